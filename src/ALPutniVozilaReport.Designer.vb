@@ -1,0 +1,820 @@
+Partial Class ALPutniVozilaReport
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+    'NOTE: The following procedure is required by the report designer
+    'It can be modified using the report designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Detail = New DevExpress.XtraReports.UI.DetailBand()
+        Me.XrLabel4 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrTable3 = New DevExpress.XtraReports.UI.XRTable()
+        Me.XrTableRow12 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell130 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell131 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTable4 = New DevExpress.XtraReports.UI.XRTable()
+        Me.XrTableRow14 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell150 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow15 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell152 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell153 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell124 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell132 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTable5 = New DevExpress.XtraReports.UI.XRTable()
+        Me.XrTableRow13 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell129 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow16 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell134 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell126 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell135 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTable6 = New DevExpress.XtraReports.UI.XRTable()
+        Me.XrTableRow17 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell137 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow18 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell139 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell140 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell141 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell136 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell128 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell133 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell125 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow19 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell127 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell147 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell138 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell142 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell148 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell149 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell151 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell154 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell155 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell143 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell144 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell145 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell146 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow20 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell156 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell157 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell158 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell159 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell160 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell161 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell162 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell163 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell164 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell165 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell166 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell167 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell168 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow23 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell195 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell196 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell197 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell198 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell199 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell200 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell201 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell202 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell203 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell204 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell205 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell206 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell207 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow25 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell221 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell222 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell223 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell224 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell225 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell226 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell227 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell228 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell229 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell230 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell231 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell232 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell233 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow24 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell208 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell209 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell210 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell211 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell212 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell213 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell214 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell215 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell216 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell217 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell218 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell219 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell220 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow22 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell182 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell183 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell184 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell185 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell186 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell187 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell188 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell189 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell190 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell191 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell192 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell193 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell194 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow26 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell234 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell235 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell236 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell237 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell238 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell239 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell240 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell241 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell242 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell243 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell244 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell245 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell246 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow27 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell247 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell248 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell249 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell250 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell251 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell252 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell253 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell254 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell255 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell256 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell257 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell258 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell259 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow29 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell273 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell274 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell275 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell276 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell277 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell278 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell279 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell280 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell281 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell282 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell283 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell284 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell285 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow30 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell286 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell287 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell288 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell289 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell290 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell291 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell292 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell293 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell294 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell295 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell296 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell297 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell298 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow28 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell260 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell261 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell262 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell263 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell264 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell265 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell266 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell267 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell268 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell269 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell270 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell271 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell272 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow21 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell169 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell170 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell171 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell172 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell173 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell174 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell175 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell176 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell177 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell178 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell179 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell180 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell181 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow42 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell442 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell443 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell444 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell445 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell446 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell447 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell448 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell449 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell450 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell451 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell452 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell453 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell454 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow45 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell481 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell482 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell483 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell484 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell485 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell486 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell487 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell488 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell489 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell490 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell491 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell492 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell493 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow44 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell468 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell469 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell470 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell471 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell472 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell473 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell474 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell475 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell476 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell477 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell478 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell479 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell480 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow43 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell455 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell456 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell457 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell458 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell459 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell460 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell461 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell462 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell463 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell464 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell465 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell466 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell467 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow41 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell429 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell430 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell431 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell432 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell433 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell434 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell435 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell436 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell437 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell438 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell439 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell440 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell441 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow40 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell416 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell417 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell418 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell419 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell420 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell421 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell422 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell423 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell424 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell425 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell426 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell427 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell428 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow39 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell403 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell404 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell405 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell406 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell407 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell408 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell409 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell410 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell411 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell412 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell413 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell414 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell415 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow38 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell390 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell391 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell392 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell393 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell394 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell395 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell396 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell397 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell398 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell399 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell400 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell401 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell402 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow37 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell377 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell378 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell379 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell380 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell381 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell382 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell383 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell384 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell385 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell386 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell387 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell388 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell389 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow36 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell364 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell365 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell366 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell367 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell368 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell369 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell370 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell371 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell372 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell373 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell374 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell375 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell376 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow33 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell325 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell326 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell327 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell328 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell329 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell330 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell331 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell332 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell333 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell334 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell335 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell336 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell337 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow35 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell351 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell352 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell353 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell354 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell355 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell356 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell357 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell358 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell359 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell360 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell361 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell362 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell363 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow34 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell338 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell339 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell340 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell341 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell342 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell343 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell344 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell345 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell346 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell347 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell348 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell349 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell350 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow32 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell312 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell313 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell314 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell315 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell316 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell317 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell318 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell319 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell320 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell321 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell322 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell323 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell324 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow31 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell299 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell301 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell302 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell308 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell309 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell310 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell311 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrLine8 = New DevExpress.XtraReports.UI.XRLine()
+        Me.XrLine9 = New DevExpress.XtraReports.UI.XRLine()
+        Me.XrLine6 = New DevExpress.XtraReports.UI.XRLine()
+        Me.XrLine7 = New DevExpress.XtraReports.UI.XRLine()
+        Me.XrLabel29 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel28 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel27 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrTable2 = New DevExpress.XtraReports.UI.XRTable()
+        Me.XrTableRow3 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell7 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell19 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell11 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell12 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell16 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell8 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell9 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell15 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell14 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell10 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell13 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell17 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell18 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow5 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell33 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell34 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell35 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell36 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell37 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell38 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell39 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell40 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell41 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell42 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell43 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell44 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell45 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow4 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell20 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell21 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell22 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell23 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell24 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell25 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell26 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell27 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell28 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell29 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell30 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell31 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell32 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow6 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell46 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell47 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell48 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell49 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell50 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell51 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell52 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell53 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell54 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell55 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell56 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell57 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell58 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow7 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell59 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell60 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell61 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell62 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell63 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell64 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell65 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell66 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell67 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell68 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell69 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell70 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell71 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow8 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell72 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell73 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell74 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell75 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell76 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell77 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell78 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell79 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell80 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell81 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell82 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell83 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell84 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow9 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell85 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell86 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell87 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell88 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell89 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell90 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell91 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell92 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell93 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell94 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell95 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell96 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell97 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow10 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell98 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell99 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell100 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell101 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell102 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell103 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell104 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell105 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell106 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell107 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell108 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell109 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell110 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow11 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell111 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell112 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell113 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell114 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell115 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell116 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell117 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell118 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell119 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell120 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell121 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell122 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell123 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrLabel26 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel25 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel24 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel23 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel22 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLine5 = New DevExpress.XtraReports.UI.XRLine()
+        Me.XrLine4 = New DevExpress.XtraReports.UI.XRLine()
+        Me.XrLine3 = New DevExpress.XtraReports.UI.XRLine()
+        Me.XrLine2 = New DevExpress.XtraReports.UI.XRLine()
+        Me.XrTable1 = New DevExpress.XtraReports.UI.XRTable()
+        Me.XrTableRow2 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell4 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell5 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell6 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow1 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell1 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell2 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell3 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrLabel21 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel20 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel19 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel18 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel17 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel16 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel15 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel14 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel13 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLine1 = New DevExpress.XtraReports.UI.XRLine()
+        Me.XrLabel12 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel11 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel10 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel9 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel8 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel7 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel6 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel5 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.txtMojaFirmaGrad = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel3 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.txtMojaFirma = New DevExpress.XtraReports.UI.XRLabel()
+        Me.lbl2 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel2 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel1 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.lblOTP = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel30 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.TopMargin = New DevExpress.XtraReports.UI.TopMarginBand()
+        Me.BottomMargin = New DevExpress.XtraReports.UI.BottomMarginBand()
+        Me.PIzvjestaji1 = New LineWin.PIzvjestaji()
+        CType(Me.XrTable3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.XrTable4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.XrTable5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.XrTable6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.XrTable2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.XrTable1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PIzvjestaji1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+        '
+        'Detail
+        '
+        Me.Detail.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrLabel4, Me.XrTable3, Me.XrLine8, Me.XrLine9, Me.XrLine6, Me.XrLine7, Me.XrLabel29, Me.XrLabel28, Me.XrLabel27, Me.XrTable2, Me.XrLabel26, Me.XrLabel25, Me.XrLabel24, Me.XrLabel23, Me.XrLabel22, Me.XrLine5, Me.XrLine4, Me.XrLine3, Me.XrLine2, Me.XrTable1, Me.XrLabel21, Me.XrLabel20, Me.XrLabel19, Me.XrLabel18, Me.XrLabel17, Me.XrLabel16, Me.XrLabel15, Me.XrLabel14, Me.XrLabel13, Me.XrLine1, Me.XrLabel12, Me.XrLabel11, Me.XrLabel10, Me.XrLabel9, Me.XrLabel8, Me.XrLabel7, Me.XrLabel6, Me.XrLabel5, Me.txtMojaFirmaGrad, Me.XrLabel3, Me.txtMojaFirma, Me.lbl2, Me.XrLabel2, Me.XrLabel1, Me.lblOTP, Me.XrLabel30})
+        Me.Detail.Dpi = 254.0!
+        Me.Detail.Font = New System.Drawing.Font("Tahoma", 8.0!)
+        Me.Detail.HeightF = 3821.0!
+        Me.Detail.Name = "Detail"
+        Me.Detail.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.Detail.StylePriority.UseFont = False
+        Me.Detail.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        '
+        'XrLabel4
+        '
+        Me.XrLabel4.Borders = CType(0, DevExpress.XtraPrinting.BorderSide)
+        Me.XrLabel4.CanGrow = False
+        Me.XrLabel4.Dpi = 254.0!
+        Me.XrLabel4.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.XrLabel4.LocationFloat = New DevExpress.Utils.PointFloat(160.5139!, 1905.0!)
+        Me.XrLabel4.Name = "XrLabel4"
+        Me.XrLabel4.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrLabel4.SizeF = New System.Drawing.SizeF(985.7615!, 50.0!)
+        Me.XrLabel4.StylePriority.UseBorders = False
+        Me.XrLabel4.StylePriority.UseFont = False
+        Me.XrLabel4.StylePriority.UseTextAlignment = False
+        Me.XrLabel4.Text = "EVIDENCIJA KORIŠTENJA AUTOMOBILA"
+        Me.XrLabel4.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrLabel4.WordWrap = False
+        '
+        'XrTable3
+        '
+        Me.XrTable3.Borders = CType((((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Top) _
+            Or DevExpress.XtraPrinting.BorderSide.Right) _
+            Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.XrTable3.Dpi = 254.0!
+        Me.XrTable3.LocationFloat = New DevExpress.Utils.PointFloat(24.99998!, 1955.0!)
+        Me.XrTable3.Name = "XrTable3"
+        Me.XrTable3.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {Me.XrTableRow12, Me.XrTableRow19, Me.XrTableRow20, Me.XrTableRow23, Me.XrTableRow25, Me.XrTableRow24, Me.XrTableRow22, Me.XrTableRow26, Me.XrTableRow27, Me.XrTableRow29, Me.XrTableRow30, Me.XrTableRow28, Me.XrTableRow21, Me.XrTableRow42, Me.XrTableRow45, Me.XrTableRow44, Me.XrTableRow43, Me.XrTableRow41, Me.XrTableRow40, Me.XrTableRow39, Me.XrTableRow38, Me.XrTableRow37, Me.XrTableRow36, Me.XrTableRow33, Me.XrTableRow35, Me.XrTableRow34, Me.XrTableRow32, Me.XrTableRow31})
+        Me.XrTable3.SizeF = New System.Drawing.SizeF(2716.84!, 1768.86!)
+        Me.XrTable3.StylePriority.UseBorders = False
+        Me.XrTable3.StylePriority.UseTextAlignment = False
+        Me.XrTable3.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        '
+        'XrTableRow12
+        '
+        Me.XrTableRow12.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell130, Me.XrTableCell131, Me.XrTableCell124, Me.XrTableCell132, Me.XrTableCell128, Me.XrTableCell133, Me.XrTableCell125})
+        Me.XrTableRow12.Dpi = 254.0!
+        Me.XrTableRow12.Name = "XrTableRow12"
+        Me.XrTableRow12.Weight = 0.4005571200208599R
+        '
+        'XrTableCell130
+        '
+        Me.XrTableCell130.Angle = 90.0!
+        Me.XrTableCell130.Dpi = 254.0!
+        Me.XrTableCell130.Name = "XrTableCell130"
+        Me.XrTableCell130.Text = "Datum"
+        Me.XrTableCell130.Weight = 0.1674003141663088R
+        '
+        'XrTableCell131
+        '
+        Me.XrTableCell131.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrTable4})
+        Me.XrTableCell131.Dpi = 254.0!
+        Me.XrTableCell131.Name = "XrTableCell131"
+        Me.XrTableCell131.Text = "XrTableCell131"
+        Me.XrTableCell131.Weight = 0.4661168988582204R
+        '
+        'XrTable4
+        '
+        Me.XrTable4.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.XrTable4.Dpi = 254.0!
+        Me.XrTable4.LocationFloat = New DevExpress.Utils.PointFloat(3.433228E-05!, 0.0!)
+        Me.XrTable4.Name = "XrTable4"
+        Me.XrTable4.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {Me.XrTableRow14, Me.XrTableRow15})
+        Me.XrTable4.SizeF = New System.Drawing.SizeF(417.6666!, 167.4714!)
+        Me.XrTable4.StylePriority.UseBorders = False
+        '
+        'XrTableRow14
+        '
+        Me.XrTableRow14.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell150})
+        Me.XrTableRow14.Dpi = 254.0!
+        Me.XrTableRow14.Name = "XrTableRow14"
+        Me.XrTableRow14.Weight = 0.6492151862444309R
+        '
+        'XrTableCell150
+        '
+        Me.XrTableCell150.Borders = DevExpress.XtraPrinting.BorderSide.Bottom
+        Me.XrTableCell150.Dpi = 254.0!
+        Me.XrTableCell150.Name = "XrTableCell150"
+        Me.XrTableCell150.StylePriority.UseBorders = False
+        Me.XrTableCell150.Text = "Stanje brojila (km)"
+        Me.XrTableCell150.Weight = 2.8994373191307257R
+        '
+        'XrTableRow15
+        '
+        Me.XrTableRow15.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell152, Me.XrTableCell153})
+        Me.XrTableRow15.Dpi = 254.0!
+        Me.XrTableRow15.Name = "XrTableRow15"
+        Me.XrTableRow15.Weight = 0.9498882140371727R
+        '
+        'XrTableCell152
+        '
+        Me.XrTableCell152.Borders = DevExpress.XtraPrinting.BorderSide.Right
+        Me.XrTableCell152.Dpi = 254.0!
+        Me.XrTableCell152.Name = "XrTableCell152"
+        Me.XrTableCell152.StylePriority.UseBorders = False
+        Me.XrTableCell152.Text = "Početno"
+        Me.XrTableCell152.Weight = 1.3402551666774936R
+        '
+        'XrTableCell153
+        '
+        Me.XrTableCell153.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.XrTableCell153.Dpi = 254.0!
+        Me.XrTableCell153.Name = "XrTableCell153"
+        Me.XrTableCell153.StylePriority.UseBorders = False
+        Me.XrTableCell153.Text = "Krajnje"
+        Me.XrTableCell153.Weight = 1.5591821524532323R
+        '
+        'XrTableCell124
+        '
+        Me.XrTableCell124.Dpi = 254.0!
+        Me.XrTableCell124.Name = "XrTableCell124"
+        Me.XrTableCell124.Text = "Relacija kretanja od ....... do ......."
+        Me.XrTableCell124.Weight = 0.6178283353262908R
+        '
+        'XrTableCell132
+        '
+        Me.XrTableCell132.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrTable5})
+        Me.XrTableCell132.Dpi = 254.0!
+        Me.XrTableCell132.Name = "XrTableCell132"
+        Me.XrTableCell132.Text = "XrTableCell132"
+        Me.XrTableCell132.Weight = 1.1718024083121354R
+        '
+        'XrTable5
+        '
+        Me.XrTable5.Dpi = 254.0!
+        Me.XrTable5.LocationFloat = New DevExpress.Utils.PointFloat(1.907349E-05!, 0.0!)
+        Me.XrTable5.Name = "XrTable5"
+        Me.XrTable5.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {Me.XrTableRow13, Me.XrTableRow16})
+        Me.XrTable5.SizeF = New System.Drawing.SizeF(1050.0!, 168.8596!)
+        '
+        'XrTableRow13
+        '
+        Me.XrTableRow13.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell129})
+        Me.XrTableRow13.Dpi = 254.0!
+        Me.XrTableRow13.Name = "XrTableRow13"
+        Me.XrTableRow13.Weight = 0.43562076467609806R
+        '
+        'XrTableCell129
+        '
+        Me.XrTableCell129.Borders = DevExpress.XtraPrinting.BorderSide.Bottom
+        Me.XrTableCell129.Dpi = 254.0!
+        Me.XrTableCell129.Name = "XrTableCell129"
+        Me.XrTableCell129.StylePriority.UseBorders = False
+        Me.XrTableCell129.StylePriority.UseTextAlignment = False
+        Me.XrTableCell129.Text = "V R I J E M E"
+        Me.XrTableCell129.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell129.Weight = 3.0R
+        '
+        'XrTableRow16
+        '
+        Me.XrTableRow16.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell134, Me.XrTableCell126, Me.XrTableCell135, Me.XrTableCell136})
+        Me.XrTableRow16.Dpi = 254.0!
+        Me.XrTableRow16.Name = "XrTableRow16"
+        Me.XrTableRow16.Weight = 1.1634826356055052R
+        '
+        'XrTableCell134
+        '
+        Me.XrTableCell134.Borders = DevExpress.XtraPrinting.BorderSide.Right
+        Me.XrTableCell134.Dpi = 254.0!
+        Me.XrTableCell134.Name = "XrTableCell134"
+        Me.XrTableCell134.StylePriority.UseBorders = False
+        Me.XrTableCell134.Text = "polaska sat/min"
+        Me.XrTableCell134.Weight = 0.5000000510175827R
+        '
+        'XrTableCell126
+        '
+        Me.XrTableCell126.Borders = DevExpress.XtraPrinting.BorderSide.Right
+        Me.XrTableCell126.Dpi = 254.0!
+        Me.XrTableCell126.Name = "XrTableCell126"
+        Me.XrTableCell126.StylePriority.UseBorders = False
+        Me.XrTableCell126.Text = "dolaska sat/min"
+        Me.XrTableCell126.Weight = 0.5000000389071154R
+        '
+        'XrTableCell135
+        '
+        Me.XrTableCell135.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrTable6})
+        Me.XrTableCell135.Dpi = 254.0!
+        Me.XrTableCell135.Name = "XrTableCell135"
+        Me.XrTableCell135.Text = "XrTableCell135"
+        Me.XrTableCell135.Weight = 1.5000004790957062R
+        '
+        'XrTable6
+        '
+        Me.XrTable6.Dpi = 254.0!
+        Me.XrTable6.LocationFloat = New DevExpress.Utils.PointFloat(0.0001411438!, 0.0002441406!)
+        Me.XrTable6.Name = "XrTable6"
+        Me.XrTable6.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {Me.XrTableRow17, Me.XrTableRow18})
+        Me.XrTable6.SizeF = New System.Drawing.SizeF(525.0!, 121.4712!)
+        '
+        'XrTableRow17
+        '
+        Me.XrTableRow17.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell137})
+        Me.XrTableRow17.Dpi = 254.0!
+        Me.XrTableRow17.Name = "XrTableRow17"
+        Me.XrTableRow17.Weight = 0.5168710307731058R
+        '
+        'XrTableCell137
+        '
+        Me.XrTableCell137.Borders = DevExpress.XtraPrinting.BorderSide.Bottom
+        Me.XrTableCell137.Dpi = 254.0!
+        InitializeComponentPart2()
+        InitializeComponentPart3()
+        InitializeComponentPart4()
+        InitializeComponentPart5()
+        InitializeComponentPart6()
+
+    End Sub
+
+End Class

@@ -1,0 +1,60 @@
+Partial Class ArtikliForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents lblKontoPrihoda As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnKontoPrihoda As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LayoutControl2 As DevExpress.XtraLayout.LayoutControl
+    Friend WithEvents LayoutControlGroup2 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents txtNaziv2 As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents txtJM As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TabbedControlGroup1 As DevExpress.XtraLayout.TabbedControlGroup
+    Friend WithEvents LayoutOsnovno As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents lblJM As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblNaziv2 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutOstalo As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents txtKatBr As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblKatBr As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LookUpGrupa As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LookUpTarifa As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents lblTarifa As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblGrupa As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lbnUvoznik As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnProizvodjac As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtUvoznik As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtProizvodjac As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblProizvodjac As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblUvoznik As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents nazivProizvodjac As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents nazivUvoznik As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents EmptySpaceItem2 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents GCSklad As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GViewSklad As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents Skladista As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents colSKL_KONTO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSKL_NAZIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSKL_Aktivno As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents lblImgArtikal As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents imgArtikal As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents Slika As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents OdabirSlike As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtGarancija As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblGarancija As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents btnBarkodovi As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents lblBarkodovi As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ceMasaBruto As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents ceZapremina As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents ceMasaNeto As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblMasaNeto As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblZapremina As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblMasaBruto As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ceTrosarina As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents ceKalo As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblKalo As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblTrosarina As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LookUpDrzavaPorijekla As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents txtPakovanje As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblPakovanje As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblDrzavaPorijekla As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtDaniTrajanja As DevExpress.XtraEditors.TextEdit
+
+End Class

@@ -1,0 +1,557 @@
+Option Strict Off
+Option Explicit On
+
+Imports LineWin
+Namespace Global.BelneRio
+Partial Public Class RMIzvjestaji
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class RazduzniListDataTable
+        Inherits Global.System.Data.TypedTableBase(Of RazduzniListRow)
+        
+        Private columnC_NAZIVTARIFE As Global.System.Data.DataColumn
+        
+        Private columnC_TARIFA As Global.System.Data.DataColumn
+        
+        Private columnC_NAIMENOVANJE As Global.System.Data.DataColumn
+        
+        Private columnR_EX As Global.System.Data.DataColumn
+        
+        Private columnD_JM As Global.System.Data.DataColumn
+        
+        Private columnD_ULAZ As Global.System.Data.DataColumn
+        
+        Private columnD_CIJENA As Global.System.Data.DataColumn
+        
+        Private columnD_IZLAZ As Global.System.Data.DataColumn
+        
+        Private columnR_NAZIV As Global.System.Data.DataColumn
+        
+        Private columnD_VRIJEDNOST As Global.System.Data.DataColumn
+        
+        Private columnK_RMZ_DOK As Global.System.Data.DataColumn
+        
+        Private columnK_RMZ_DATDOK As Global.System.Data.DataColumn
+        
+        Private columnK_RMZ_PRIMALAC As Global.System.Data.DataColumn
+        
+        Private columnK_RMZ_DOKPRATECI As Global.System.Data.DataColumn
+        
+        Private columnK_RMZ_DATDOKPRATECI As Global.System.Data.DataColumn
+        
+        Private columnF_RMZ_PARTNER As Global.System.Data.DataColumn
+        
+        Private columnUG_BROJUGOVORA As Global.System.Data.DataColumn
+        
+        Private columnUG_DATUMUGOVORA As Global.System.Data.DataColumn
+        
+        Private columnUG_NAPOMENA As Global.System.Data.DataColumn
+        
+        Private columnUG_NASLOV As Global.System.Data.DataColumn
+        
+        Private columnUG_TOTALVRIJEDNOST As Global.System.Data.DataColumn
+        
+        Private columnR_EXGRUPA As Global.System.Data.DataColumn
+        
+        Private columnC_NAIMENOVANJEINT As Global.System.Data.DataColumn
+        
+        Private columnUG_ZAVRSETKA As Global.System.Data.DataColumn
+        
+        Private columnP_SAMOUCD As Global.System.Data.DataColumn
+        
+        Private columnP_SAMORBR As Global.System.Data.DataColumn
+        
+        Private columnP_SAMOKOL As Global.System.Data.DataColumn
+        
+        Private columnP_SAMOUCD2 As Global.System.Data.DataColumn
+        
+        Private columnP_SAMORBR2 As Global.System.Data.DataColumn
+        
+        Private columnP_SAMOKOL2 As Global.System.Data.DataColumn
+        
+        Private columnP_SAMOUCD3 As Global.System.Data.DataColumn
+        
+        Private columnP_SAMORBR3 As Global.System.Data.DataColumn
+        
+        Private columnP_SAMOKOL3 As Global.System.Data.DataColumn
+        
+        Private columnP_SAMOUCD4 As Global.System.Data.DataColumn
+        
+        Private columnP_SAMORBR4 As Global.System.Data.DataColumn
+        
+        Private columnP_SAMOKOL4 As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnC_NAZIVTARIFE = New Global.System.Data.DataColumn("C_NAZIVTARIFE", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnC_NAZIVTARIFE)
+            Me.columnC_TARIFA = New Global.System.Data.DataColumn("C_TARIFA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnC_TARIFA)
+            Me.columnC_NAIMENOVANJE = New Global.System.Data.DataColumn("C_NAIMENOVANJE", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnC_NAIMENOVANJE)
+            Me.columnR_EX = New Global.System.Data.DataColumn("R_EX", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnR_EX)
+            Me.columnD_JM = New Global.System.Data.DataColumn("D_JM", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD_JM)
+            Me.columnD_ULAZ = New Global.System.Data.DataColumn("D_ULAZ", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD_ULAZ)
+            Me.columnD_CIJENA = New Global.System.Data.DataColumn("D_CIJENA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD_CIJENA)
+            Me.columnD_IZLAZ = New Global.System.Data.DataColumn("D_IZLAZ", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD_IZLAZ)
+            Me.columnR_NAZIV = New Global.System.Data.DataColumn("R_NAZIV", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnR_NAZIV)
+            Me.columnD_VRIJEDNOST = New Global.System.Data.DataColumn("D_VRIJEDNOST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD_VRIJEDNOST)
+            Me.columnK_RMZ_DOK = New Global.System.Data.DataColumn("K_RMZ_DOK", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnK_RMZ_DOK)
+            Me.columnK_RMZ_DATDOK = New Global.System.Data.DataColumn("K_RMZ_DATDOK", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnK_RMZ_DATDOK)
+            Me.columnK_RMZ_PRIMALAC = New Global.System.Data.DataColumn("K_RMZ_PRIMALAC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnK_RMZ_PRIMALAC)
+            Me.columnK_RMZ_DOKPRATECI = New Global.System.Data.DataColumn("K_RMZ_DOKPRATECI", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnK_RMZ_DOKPRATECI)
+            Me.columnK_RMZ_DATDOKPRATECI = New Global.System.Data.DataColumn("K_RMZ_DATDOKPRATECI", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnK_RMZ_DATDOKPRATECI)
+            Me.columnF_RMZ_PARTNER = New Global.System.Data.DataColumn("F_RMZ_PARTNER", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnF_RMZ_PARTNER)
+            Me.columnUG_BROJUGOVORA = New Global.System.Data.DataColumn("UG_BROJUGOVORA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUG_BROJUGOVORA)
+            Me.columnUG_DATUMUGOVORA = New Global.System.Data.DataColumn("UG_DATUMUGOVORA", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUG_DATUMUGOVORA)
+            Me.columnUG_NAPOMENA = New Global.System.Data.DataColumn("UG_NAPOMENA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUG_NAPOMENA)
+            Me.columnUG_NASLOV = New Global.System.Data.DataColumn("UG_NASLOV", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUG_NASLOV)
+            Me.columnUG_TOTALVRIJEDNOST = New Global.System.Data.DataColumn("UG_TOTALVRIJEDNOST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUG_TOTALVRIJEDNOST)
+            Me.columnR_EXGRUPA = New Global.System.Data.DataColumn("R_EXGRUPA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnR_EXGRUPA)
+            Me.columnC_NAIMENOVANJEINT = New Global.System.Data.DataColumn("C_NAIMENOVANJEINT", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnC_NAIMENOVANJEINT)
+            Me.columnUG_ZAVRSETKA = New Global.System.Data.DataColumn("UG_ZAVRSETKA", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUG_ZAVRSETKA)
+            Me.columnP_SAMOUCD = New Global.System.Data.DataColumn("P_SAMOUCD", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnP_SAMOUCD)
+            Me.columnP_SAMORBR = New Global.System.Data.DataColumn("P_SAMORBR", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnP_SAMORBR)
+            Me.columnP_SAMOKOL = New Global.System.Data.DataColumn("P_SAMOKOL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnP_SAMOKOL)
+            Me.columnP_SAMOUCD2 = New Global.System.Data.DataColumn("P_SAMOUCD2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnP_SAMOUCD2)
+            Me.columnP_SAMORBR2 = New Global.System.Data.DataColumn("P_SAMORBR2", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnP_SAMORBR2)
+            Me.columnP_SAMOKOL2 = New Global.System.Data.DataColumn("P_SAMOKOL2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnP_SAMOKOL2)
+            Me.columnP_SAMOUCD3 = New Global.System.Data.DataColumn("P_SAMOUCD3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnP_SAMOUCD3)
+            Me.columnP_SAMORBR3 = New Global.System.Data.DataColumn("P_SAMORBR3", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnP_SAMORBR3)
+            Me.columnP_SAMOKOL3 = New Global.System.Data.DataColumn("P_SAMOKOL3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnP_SAMOKOL3)
+            Me.columnP_SAMOUCD4 = New Global.System.Data.DataColumn("P_SAMOUCD4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnP_SAMOUCD4)
+            Me.columnP_SAMORBR4 = New Global.System.Data.DataColumn("P_SAMORBR4", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnP_SAMORBR4)
+            Me.columnP_SAMOKOL4 = New Global.System.Data.DataColumn("P_SAMOKOL4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnP_SAMOKOL4)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function NewRazduzniListRow() As RazduzniListRow
+            Return CType(Me.NewRow,RazduzniListRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New RazduzniListRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(RazduzniListRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.RazduzniListRowChangedEvent) Is Nothing) Then
+                RaiseEvent RazduzniListRowChanged(Me, New RazduzniListRowChangeEvent(CType(e.Row,RazduzniListRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.RazduzniListRowChangingEvent) Is Nothing) Then
+                RaiseEvent RazduzniListRowChanging(Me, New RazduzniListRowChangeEvent(CType(e.Row,RazduzniListRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.RazduzniListRowDeletedEvent) Is Nothing) Then
+                RaiseEvent RazduzniListRowDeleted(Me, New RazduzniListRowChangeEvent(CType(e.Row,RazduzniListRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.RazduzniListRowDeletingEvent) Is Nothing) Then
+                RaiseEvent RazduzniListRowDeleting(Me, New RazduzniListRowChangeEvent(CType(e.Row,RazduzniListRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub RemoveRazduzniListRow(ByVal row As RazduzniListRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As RMIzvjestaji = New RMIzvjestaji()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "RazduzniListDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class NarucenoIsporucenoDTDataTable
+        Inherits Global.System.Data.TypedTableBase(Of NarucenoIsporucenoDTRow)
+        
+        Private columnGRUPA1 As Global.System.Data.DataColumn
+        
+        Private columnGRUPA2 As Global.System.Data.DataColumn
+        
+        Private columnGRUPA3 As Global.System.Data.DataColumn
+        
+        Private columnGRUPA4 As Global.System.Data.DataColumn
+        
+        Private columnDOK As Global.System.Data.DataColumn
+        
+        Private columnDATDOK As Global.System.Data.DataColumn
+        
+        Private columnVRSTADOK As Global.System.Data.DataColumn
+        
+        Private columnUG As Global.System.Data.DataColumn
+        
+        Private columnNA As Global.System.Data.DataColumn
+        
+        Private columnPO As Global.System.Data.DataColumn
+        
+        Private columnIS As Global.System.Data.DataColumn
+        
+        Private columnRA As Global.System.Data.DataColumn
+        
+        Private columnSIFRA As Global.System.Data.DataColumn
+        
+        Private columnKATBR As Global.System.Data.DataColumn
+        
+        Private columnJM As Global.System.Data.DataColumn
+        
+        Private columnUG_KM As Global.System.Data.DataColumn
+        
+        Private columnNA_KM As Global.System.Data.DataColumn
+        
+        Private columnPO_KM As Global.System.Data.DataColumn
+        
+        Private columnIS_KM As Global.System.Data.DataColumn
+        
+        Private columnRA_KM As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "NarucenoIsporucenoDT"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property GRUPA1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGRUPA1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property GRUPA2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGRUPA2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property GRUPA3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGRUPA3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property GRUPA4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGRUPA4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property DOKColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDOK
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property DATDOKColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDATDOK
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property VRSTADOKColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVRSTADOK
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property UGColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUG
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property NAColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNA
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property POColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPO
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property ISColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIS
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property RAColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRA
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property SIFRAColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSIFRA
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property KATBRColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKATBR
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property JMColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnJM
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property UG_KMColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUG_KM
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property NA_KMColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNA_KM
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property PO_KMColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPO_KM
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property IS_KMColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIS_KM
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property RA_KMColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRA_KM
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As NarucenoIsporucenoDTRow
+            Get
+                Return CType(Me.Rows(index),NarucenoIsporucenoDTRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event NarucenoIsporucenoDTRowChanging As NarucenoIsporucenoDTRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event NarucenoIsporucenoDTRowChanged As NarucenoIsporucenoDTRowChangeEventHandler
+        
+    End Class
+    
+End Class
+End Namespace

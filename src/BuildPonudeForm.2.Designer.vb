@@ -1,0 +1,56 @@
+Partial Class BuildPonudeForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents cm_autoFakture As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents pnlSta As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents btnOtkaziSta As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnSnimiSta As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents deDatum As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lblDatum As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtBroj As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblBroj As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnPartner As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtPartner As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblPartner As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtNaziv As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblNaziv As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceKoef As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblKoef As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtNapomena As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents lblNapomena As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnSnimiIzgled As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnServisKreiranjeStornoFakture As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnDefaultIzgled As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents imlPopup As System.Windows.Forms.ImageList
+    Friend WithEvents cm_KreirajStornoDok As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents colDDC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents col_DOCFLAG As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents TLV As DevExpress.XtraTreeList.TreeList
+    Friend WithEvents tlvSKL_KONTO As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents tlvK_OPISKONTA As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents tlvVrstaPrava As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents tlvID As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents tlvParentID As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents txtRBR As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblRBr As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblJM As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtJM As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtOpisStavke As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents lblCijena As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceCijena As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblKol As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceKol As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblVrsta As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cboVrsta As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents lblKooperant As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cboKooperant As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GCNorme As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GVNorme As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colNormaID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colNazivNorme As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colJMNorme As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colKoefRad As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colKoefMat As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnNewNorme As DevExpress.XtraEditors.SimpleButton
+End Class

@@ -1,0 +1,50 @@
+Partial Class CRMForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents GridColumn77 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents cboOpcije As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents cm_Partneri As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cm_Partneri_UlazDob As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_Partneri_ProdKup As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cm_Tasks As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cm_Tasks_Novi As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_Tasks_Dokumenti As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_Tasks_Korespodencija As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_Tasks_Sastanci As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_Tasks_Zadaci As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_Tasks_Kampanje As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_Tasks_Proizvodi As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_Tasks_Zabiljeske As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_Tasks_Izmjeni As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_Tasks_Brisi As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cm_Tasks_Print As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_Tasks_EMail As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cm_Tasks_UlaziDob As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_Tasks_ProdajaKup As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cm_Tasks_DM_Prikazi As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_Tasks_DM_Brisi As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IL As System.Windows.Forms.ImageList
+    Friend WithEvents cotDocFlag As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents REP_ImageCombo As DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
+    Friend WithEvents PrintGControl As DevExpress.XtraPrinting.PrintingSystem
+    Friend WithEvents PCL_Tasks As DevExpress.XtraPrinting.PrintableComponentLink
+    Friend WithEvents cm_Partneri_Kartica_Dobavljaca As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_Partneri_Kartica_Kupaca As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cm_Partneri_Email_Kartica_Dobavljaca As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_Partneri_Email_Kartica_Kupca As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cm_Partneri_Kolone As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cm_Partneri_Novi As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_Partneri_Izmjeni As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cm_Partneri_Printaj_Listu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PCL_Partneri As DevExpress.XtraPrinting.PrintableComponentLink
+    Friend WithEvents cm_journal As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cm_journal_printaj As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,57 @@
+Partial Class CjenDobavBeldeliaForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents ceMPCCjen As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblMPCCjen As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceVPCCjen As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblVPCCjen As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceMarzaPosCjen As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblMarzaCjen As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceNCNetoCjen As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblNCNetoCjen As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnSifraCjen As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnKataloskiCjen As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkProdajnaCijenaFiksiranaCjen As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents cePopustPosCjen As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblPopustPosCjen As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceNCCjen As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblNCCjen As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkReferentnaCijenaCjen As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents chkDogovorenaCijenaCjen As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents lblNazivArtiklaCjen As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnSnimiCjen As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnOtkazCjen As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents xTPCjenDobav As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents GCCjenDobav2 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents gvCjenDobav2 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colCD_ID2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCD_DOBAVLJAC2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDobavljac2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCD_KATBR2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCD_ORGBROJ2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCD_NC2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCD_MARZAPOS2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCD_CIJENABEZ2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCD_CIJENASA2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCD_DATUM2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCD_NCNETO2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCD_POPUSTPOS2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCD_FIKSNANC2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCD_DOSTUPNOST2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCD_STARANC2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCD_PROMJENANC2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCD_GARANCIJA2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents ProgresStanjaCjen As DevExpress.XtraWaitForm.ProgressPanel
+    Friend WithEvents colSKC_STANJE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents lblReferentniID As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents colCD_NAZIV2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnUparivanje As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents colCD_SIFRA2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents lblRowHandleCjenDobav2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents colSKC_MARZA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents cm4 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cm4_UparivanjeSifre As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm4_RazduziParSifri As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_RazduziParSifri As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents chkAktivan As DevExpress.XtraEditors.CheckEdit
+End Class

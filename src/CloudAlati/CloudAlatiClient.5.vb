@@ -1,0 +1,13 @@
+Option Strict On
+Option Explicit On
+
+
+Namespace CloudAlati
+    
+    Partial Public Class CloudAlatiClient
+        Inherits System.ServiceModel.ClientBase(Of LineWin.CloudAlati.ICloudAlati)
+        Implements LineWin.CloudAlati.ICloudAlati
+        
+    End Class
+    
+End Namespace

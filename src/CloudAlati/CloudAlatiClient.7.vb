@@ -1,0 +1,12 @@
+Imports System
+Imports System.ServiceModel
+
+Namespace CloudAlati
+    
+    Partial Public Class CloudAlatiClient
+        Inherits System.ServiceModel.ClientBase(Of LineWin.CloudAlati.ICloudAlati)
+        Implements LineWin.CloudAlati.ICloudAlati
+        
+    End Class
+    
+End Namespace

@@ -1,0 +1,9 @@
+Namespace CloudGK
+    
+    Partial Public Class CloudGKClient
+        Inherits System.ServiceModel.ClientBase(Of LineWin.CloudGK.ICloudGK)
+        Implements LineWin.CloudGK.ICloudGK
+        
+    End Class
+    
+End Namespace

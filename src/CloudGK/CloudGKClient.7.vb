@@ -1,0 +1,13 @@
+Option Strict On
+Option Explicit On
+
+
+Namespace CloudGK
+    
+    Partial Public Class CloudGKClient
+        Inherits System.ServiceModel.ClientBase(Of LineWin.CloudGK.ICloudGK)
+        Implements LineWin.CloudGK.ICloudGK
+        
+    End Class
+    
+End Namespace

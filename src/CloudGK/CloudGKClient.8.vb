@@ -1,0 +1,15 @@
+Option Strict On
+Option Explicit On
+
+Imports System
+Imports System.ServiceModel
+
+
+Namespace CloudGK
+    
+    Partial Public Class CloudGKClient
+        Inherits System.ServiceModel.ClientBase(Of LineWin.CloudGK.ICloudGK)
+        
+    End Class
+    
+End Namespace

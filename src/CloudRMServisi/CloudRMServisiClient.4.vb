@@ -1,0 +1,16 @@
+Option Strict On
+Option Explicit On
+
+Imports System
+Imports System.ServiceModel
+
+
+Namespace CloudRMServisi
+    
+    Partial Public Class CloudRMServisiClient
+        Inherits System.ServiceModel.ClientBase(Of LineWin.CloudRMServisi.ICloudRMServisi)
+        Implements LineWin.CloudRMServisi.ICloudRMServisi
+        
+    End Class
+    
+End Namespace

@@ -1,0 +1,13 @@
+Option Strict On
+Option Explicit On
+
+
+Namespace CloudRMServisi
+    
+    Partial Public Class CloudRMServisiClient
+        Inherits System.ServiceModel.ClientBase(Of LineWin.CloudRMServisi.ICloudRMServisi)
+        Implements LineWin.CloudRMServisi.ICloudRMServisi
+        
+    End Class
+    
+End Namespace

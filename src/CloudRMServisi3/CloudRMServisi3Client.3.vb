@@ -1,0 +1,16 @@
+Option Strict On
+Option Explicit On
+
+Imports System
+Imports System.ServiceModel
+
+
+Namespace CloudRMServisi3
+    
+    Partial Public Class CloudRMServisi3Client
+        Inherits System.ServiceModel.ClientBase(Of LineWin.CloudRMServisi3.ICloudRMServisi3)
+        Implements LineWin.CloudRMServisi3.ICloudRMServisi3
+        
+    End Class
+    
+End Namespace

@@ -1,0 +1,4 @@
+Partial Class DrzaveKantoniOpcineForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

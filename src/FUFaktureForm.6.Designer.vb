@@ -1,0 +1,52 @@
+Partial Class FUFaktureForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents btnNovaStavka As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnIzmjeniStavku As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cboGodina As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents PopupZaglavlja As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents btnNovaFakturaIzPomocnih As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents imlDoc As System.Windows.Forms.ImageList
+    Friend WithEvents pnlZag As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents ComboVrstaFakture As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents txtBF As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblBF As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GCNacinPlacanja As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GVNacinPlacanja As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colNP_RMZ_ID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colNP_ID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepNacinPlacanja As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents colNP_NAZIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_UPLATA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepIznosUplate As DevExpress.XtraEditors.Repository.RepositoryItemCalcEdit
+    Friend WithEvents txtNapomena As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents lblNapomena As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtBFStornoDokumenta As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblBFStornoDokumenta As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblValuta As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnObrJed As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtObrJed As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblObrJed As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents deDPO As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents txtDpoDani As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblDPO As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblVrstaFakture As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnKontoPar As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtKontoPar As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblKontoPar As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnKupac As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtKupac As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblKupac As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents deDatum As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lblDatum As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtBroj As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblBroj As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PictureEdit2 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents lblPoslovnePolitike As DevExpress.XtraEditors.LabelControl
+End Class

@@ -1,0 +1,53 @@
+Partial Class FUFaktureForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents colPOPUST2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPOREZ2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIZNOSBEZ2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIZNOSSA2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colVS2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_STATUS2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnOtkaziSta As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents colP_UPOZORENJE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents LookUpValuta As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents btnSnimiIzgled As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnDefaultIzgled As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnServisPredracuni As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnServisiKreiranjeStornoFakture As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnKopiranjeDokumenta As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PopupServisi As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents cm As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cm_view As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_new As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_SerBr As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_kopiranje As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_PreuzmiNC As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_autoFakture As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_KreirajStornoDok As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Cm_NovaFakturaizPredrn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cm_newTemp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_brisi As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PopupSnimiSta As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents btnSnimiStaZatvori As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents EmptySpaceItem2 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents EmptySpaceItem3 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents EmptySpaceItem4 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents LookUpTarifa As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents lblTarifa As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents btnPopis As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PopupPrint As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents colAGP_NAZIV2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAGP_NAZIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnServisiFakturaIzPomocnih As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colRMS_TARIFA2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_TARIFA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_POS_PLUKASE2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_POS_PLUKASE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GCCijene As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents rgVrstaCijena As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents colRMZ_ISPORUKA_STATUS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cm_Email As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,51 @@
+Partial Class FaktureForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents colRMS_IZLAZVPV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_IZLAZMPV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colVS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_MPC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents btnPrint As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents PopupPrint As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents btnPopis As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnKnjizi As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cm As ContextMenuStrip
+    Friend WithEvents cm_view As ToolStripMenuItem
+    Friend WithEvents cm_new As ToolStripMenuItem
+    Friend WithEvents col_DOCFLAG As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents Rep_ImageCombo As DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
+    Friend WithEvents colRMZ_DDC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents TableLayout As TableLayoutPanel
+    Friend WithEvents TLV As DevExpress.XtraTreeList.TreeList
+    Friend WithEvents tlvSKL_ID As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents tlvSKL_NAZIV As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents tlvVrstaPrava As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents tlvID As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents tlvParentID As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents pnlZag As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents btnOtkaziZag As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnSnimiZag As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents lblUpozorenje As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cm_SerBr As ToolStripMenuItem
+    Friend WithEvents cm_kopiranje As ToolStripMenuItem
+    Friend WithEvents cm_PreuzmiNC As ToolStripMenuItem
+    Friend WithEvents cm_autoFakture As ToolStripMenuItem
+    Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents pnlSta As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents btnOtkaziSta As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PictureEdit2 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents deDatum As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lblDatum As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtBroj As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblBroj As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnKupac As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtKupac As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblKupac As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnKontoPar As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtKontoPar As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblKontoPar As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtPrimalac As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblPrimalac As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblVrstaFakture As DevExpress.XtraEditors.LabelControl
+End Class

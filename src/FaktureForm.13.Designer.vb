@@ -1,0 +1,55 @@
+Partial Class FaktureForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents lblPopustOpis As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ComboVrstaFakture As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents cm_KreirajStornoDok As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents txtDodatniOpis As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents txtGarancija As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtSerBr As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblSerijskiBrojevi As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblGarancija As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblDodatniOpis As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents EmptySpaceItem1 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents btnSnimiSta As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents btnSnimiStaZatvori As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PopupSnimi As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents deRokTrajanja As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lblRokTrajanja As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtRokIsporuke As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblRokIsporuke As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents comboInfoArtikla As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents chkKolicina As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents chkKolicinalbl As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents colSKLADISTE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colStanje As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colUlazi As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPREDRACUNI As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIZLAZI As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPREUZETO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRASPOLOZIVO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents lblSkladRaspolozivo As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblSkladIzlazi As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblSkladPreuzeto As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblSkladUlazi As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblSkladStanje As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblSkladKonto As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblSkladPredracuni As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblSkladPredracuni1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblSkladKonto1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblSkladStanje1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblSkladUlazi1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblSkladPreuzeto1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblSkladIzlazi1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblSkladRaspolozivo1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ceMPCPopust As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents ceVPCPopust As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblVPCPopust As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblMPCPopust As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ceIznosBez As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblIznosBez As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents btnNovoZaglavlje As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents PopupZaglavlje As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents btnNovaFakturaIzPomocnih As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnKopiranjeDokumenata As DevExpress.XtraBars.BarButtonItem
+End Class

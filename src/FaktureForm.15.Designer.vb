@@ -1,0 +1,49 @@
+Partial Class FaktureForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents cm_UCDStavke As ToolStripMenuItem
+    Friend WithEvents btnExportJedinicneDeklaracije As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnExportKolicinskeDeklaracije As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnNovaFakturaizRN As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cm_Email As ToolStripMenuItem
+    Friend WithEvents cm_EmailSaListom As ToolStripMenuItem
+    Friend WithEvents colRMZ_ISPORUKA_NACIN As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_ISPORUKA_STATUS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_ISPORUKA_BROJ As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_ISPORUKA_BESPLATNA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colISPORUKA_STATUS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colISPORUKA_NACIN As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnZbirnoPrintanje As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnExportFakture As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SFD As SaveFileDialog
+    Friend WithEvents colCUSTOMSUMMPV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCUSTOMSUMMPV2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnCarinskeDadzbine As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SimpleButton4 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton3 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton2 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GCZadnjaFakturaKontrola As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblPrebaciUnos As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ZadnjaDonjaEmptyLinija As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents ceMarzaPosPopust As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblMarzaPosPopust As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents cePOSUdioZavoda As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblPOSUdioZavoda As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents colART_ZAMJENSKI As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_ZAMJENSKI2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents cm_KontrolaCijena As ToolStripMenuItem
+    Friend WithEvents btnKontrolaCijena As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnPrintLabele As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnMobilniCitaci As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnServisiMobilniCitaci As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colVPV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colMPV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents PrintGControl As DevExpress.XtraPrinting.PrintingSystem
+    Friend WithEvents PrintableComponentLink1 As DevExpress.XtraPrinting.PrintableComponentLink
+    Friend WithEvents colART_PROIZVID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_PROIZVID2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_DATUM_VRIJEME As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnPrintZPC As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnEvviriaUpraviteljKreiranje As DevExpress.XtraBars.BarButtonItem
+End Class

@@ -1,0 +1,50 @@
+Partial Class FaktureForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents btnEvviriaUpraviteljKreiranjeJedinicno As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnKopiranjeViseDokumenata As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents lblOznaka As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtOznaka As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents btnNovaFakturaPomocni As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnServisKreiranjeStavkeIzPomDok As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnNovaFakturaIzServisaVozila As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cm_Split As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cm_GlobPopust As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_KontrolaRaspolozivosti As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents colRaspolozivostStavke As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRaspolozivostStavke2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_FAKIZNOS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnServisiFakturaZaZavod As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents lbnNaziv As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnGrupa As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnLokacija As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnPakovanje As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblMPCCijen As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblVPCCijen As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cm_PromjenaPrimaoca As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents colRMS_UNESENIBARKOD As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_UNESENIBARKOD2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents cm_RokoviStavke As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnServisKreiranjeStavkiWizard As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cm_ExportKaoPonuda_V1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_ExportKaoPonuda_V2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents deDatumNarudzbe As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lblDatNarudzbe As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtNarudzba As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblNarudzba As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnVozac As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtVozac As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblVozac As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents colRMZ_VOZAC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents cm_provjeraPomocneEvidencije As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents colRMS_IZLAZNV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GLETenderi As DevExpress.XtraEditors.GridLookUpEdit
+    Friend WithEvents GridLookUpEdit1View As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colVM As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDM As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colUgovorDatum As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_IZLAZNV2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnExportJedinicneDeklaracijeCSV As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnExportKolicinskeDeklaracijeCSV As DevExpress.XtraBars.BarButtonItem
+End Class

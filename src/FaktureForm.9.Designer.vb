@@ -1,0 +1,56 @@
+Partial Class FaktureForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents GCSta As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GVSta As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents pnlDole As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents btnIzmjeniStavku As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GCZag As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GVZag As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents btnIzmjeniZaglavlje As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnIzlaz As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnNovaStavka As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnServisi As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents PopupServisi As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents btnServisPredracuni As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colRMZ_SKLADISTE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_DOK As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents SCC As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents colRMZ_ID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_DATDOK As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_PARTNER As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPARTNERNAZIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_OBRJED As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colOBRJEDNAZIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_DPO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_PRIMALAC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_PRIMALACOPIS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_VALUTA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_DOKPRATECI As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_REAL_UGOVORID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_RF As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_POS_KASA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_VD As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_PodVD As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_KNJIZENO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_ID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_SIFRA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_KATBR As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_NAZIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_JM As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_GRUPA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_IZLAZ As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_NC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_MARZA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_VPC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_POPUSTPOS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_POPUSTV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_POPUSTRACUNICA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_POPUSTOPIS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_POREZ As DevExpress.XtraGrid.Columns.GridColumn
+End Class

@@ -1,0 +1,56 @@
+Partial Class FaktureSchedule
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents GCSta As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GVSta As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents pnlDole As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents btnIzmjeniStavku As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GCZag As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GVZag As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents btnIzmjeniZaglavlje As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnIzlaz As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnNovaStavka As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents colRMZ_SKLADISTE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents SCC As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents colRMZ_ID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_PARTNER As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPARTNERNAZIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_OBRJED As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colOBRJEDNAZIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_DPO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_PRIMALAC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_PRIMALACOPIS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_VALUTA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_DOKPRATECI As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_REAL_UGOVORID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_VD As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_PodVD As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_ID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_SIFRA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_KATBR As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_NAZIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_JM As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_GRUPA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_IZLAZ As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_NC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_MARZA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_VPC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_POPUSTPOS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_POPUSTV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_POPUSTRACUNICA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_POPUSTOPIS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_POREZ As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_IZLAZVPV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_IZLAZMPV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colVS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_MPC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents Rep_ImageCombo As DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
+    Friend WithEvents TableLayout As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TLV As DevExpress.XtraTreeList.TreeList
+    Friend WithEvents tlvSKL_ID As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents tlvSKL_NAZIV As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents tlvVrstaPrava As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents tlvID As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents tlvParentID As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents pnlZag As DevExpress.XtraEditors.PanelControl
+End Class

@@ -1,0 +1,54 @@
+Partial Class FaktureSchedule
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents btnOtkaziZag As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnSnimiZag As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents lblUpozorenje As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents pnlSta As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents btnOtkaziSta As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents lbnKupac As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtKupac As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblKupac As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnKontoPar As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtKontoPar As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblKontoPar As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtPrimalac As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblPrimalac As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblVrstaFakture As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtDpoDani As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblDPO As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnObrJed As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtObrJed As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblObrJed As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblValuta As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtOtpremnica As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblOtpremnica As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblTender As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents deDatumOtpreme As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lblDatumOtpreme As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceStatVrijednostIzvoza As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblStatVrijednostIzvoza As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtNapomena As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents lblNapomena As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtPrimalacOpis As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents imlPopup As System.Windows.Forms.ImageList
+    Friend WithEvents lbnKataloski As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GCSta2 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GVSta2 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colRMS_ID2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_SIFRA2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_KATBR2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_NAZIV2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_JM2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_GRUPA2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_IZLAZ2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_NC2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_MARZA2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_VPC2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_MPC2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_POPUSTPOS2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_POPUSTV2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_POPUSTRACUNICA2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_POPUSTOPIS2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_POREZ2 As DevExpress.XtraGrid.Columns.GridColumn
+End Class

@@ -1,0 +1,65 @@
+Partial Class FaktureSchedule
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents lblMarzaPosPopust As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents cePOSUdioZavoda As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblPOSUdioZavoda As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents colART_ZAMJENSKI As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_ZAMJENSKI2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colVPV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colMPV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents PrintGControl As DevExpress.XtraPrinting.PrintingSystem
+    Friend WithEvents PrintableComponentLink1 As DevExpress.XtraPrinting.PrintableComponentLink
+    Friend WithEvents colART_PROIZVID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_PROIZVID2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents lblOznaka As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtOznaka As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents colRaspolozivostStavke As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRaspolozivostStavke2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents lbnNaziv As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnGrupa As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnLokacija As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnPakovanje As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblMPCCijen As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblVPCCijen As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents colRMS_UNESENIBARKOD As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_UNESENIBARKOD2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents deDatumNarudzbe As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lblDatNarudzbe As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtNarudzba As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblNarudzba As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnVozac As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtVozac As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblVozac As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents colRMZ_VOZAC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_IZLAZNV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GLETenderi As DevExpress.XtraEditors.GridLookUpEdit
+    Friend WithEvents GridLookUpEdit1View As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colVM As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDM As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colUgovorDatum As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_IZLAZNV2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents blbSL2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnMinMarza As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblRMS_ID As System.Windows.Forms.Label
+    Friend WithEvents colRMZ_AKTIVNO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_OPIS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents cboOpcije As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents gcMjeseci As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents colRMZ_VRIJEME As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GCPonavljanje As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents rgPonavljanje As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents MjesecnoPonavljanje As DevExpress.XtraScheduler.UI.MonthlyRecurrenceControl
+    Friend WithEvents SedmicnoPonavljanje As DevExpress.XtraScheduler.UI.WeeklyRecurrenceControl
+    Friend WithEvents DnevnoPonavljanje As DevExpress.XtraScheduler.UI.DailyRecurrenceControl
+    Friend WithEvents vrijemeIzvrsavanja As DevExpress.XtraEditors.TimeEdit
+    Friend WithEvents lblVrijeme As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents deDatumOd As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lblDatumOd As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceOmogucen As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents deKrajnjiDatum As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents ceKrajnjiDatum As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ceBezKrajnjegDatuma As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents colRMZ_POCETNI_DATUM As DevExpress.XtraGrid.Columns.GridColumn
+
+End Class

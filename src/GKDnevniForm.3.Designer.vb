@@ -1,0 +1,4 @@
+Partial Class GKDnevniForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

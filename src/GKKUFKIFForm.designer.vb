@@ -1,0 +1,64 @@
+Partial Class GKKUFKIFForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents GCC As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRBR As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDOK As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDATDOK As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPARTNER As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIZNOS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnIzlaz As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnPrintaj As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnIzmjeni As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents picKIF As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents cboOpcije As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents colKNJIGA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPDV1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPDV2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colOPIS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GCStavka As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents btnOtkazi As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnSnimi As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents lblDok As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblOpis As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblIznos As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblDatum As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtOpis As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtIznos As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDatum As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDOK As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cboKnjiga As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents lblPDV2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblPDV1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblKnjiga As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cePDV2 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents cePDV1 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents GCPrint As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents btnPrintOtkazi As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnPrintPrint As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents deDoDatuma As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents deOdDatuma As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lblDoDatuma As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblOdDatuma As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblKnjigaPrint As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cboKnjigaPrint As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents lblVN As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LookUpVN As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ceProsireni As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ceIzvan As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents lblPDV3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cePDV3 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents colPDV3 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents picKUF As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents cboGodine As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents colDATNALOG As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDOCFLAG As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents REP_ImageCombo As DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
+    Friend WithEvents colGKM_DDC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents imlDoc As System.Windows.Forms.ImageList
+    Friend WithEvents cm As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cm_view As System.Windows.Forms.ToolStripMenuItem
+
+End Class

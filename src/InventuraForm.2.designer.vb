@@ -1,0 +1,54 @@
+Partial Class InventuraForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents GCSta As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GVSta As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents pnlDole As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents btnIzmjeniStavku As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GCZag As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GVZag As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents btnNovoZaglavlje As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnIzmjeniZaglavlje As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnIzlaz As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnNovaStavka As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnServisi As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents PopupServisi As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents btnServisDonosArtikala As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colRMZ_SKLADISTE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_DOK As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents SCC As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents colRMZ_ID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_DATDOK As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_VD As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_KNJIZENO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_ID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_SIFRA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_NAZIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_JM As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colKnjigStanje As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colInvStanje As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_NC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnPrint As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents PopupPrint As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents btnPrintInvListe As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnKnjizi As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cm As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cm_view As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_new As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents col_DOCFLAG As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents Rep_ImageCombo As DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
+    Friend WithEvents colRMZ_DDC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents TableLayout As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TLV As DevExpress.XtraTreeList.TreeList
+    Friend WithEvents TLVSKL_ID As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents tlvSKL_NAZIV As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents tlvVrstaPrava As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents tlvID As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents tlvParentID As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents pnlZag As DevExpress.XtraEditors.PanelControl
+End Class

@@ -1,0 +1,56 @@
+Partial Class InventuraForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents btnOtkaziZag As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents lblDatum As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnSnimiZag As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents deDatum As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents txtBroj As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblBroj As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtNapomena As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents lblNapomena As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents btnOtkaziSta As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnSnimiSta As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents colRMS_MPC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colNivelacija As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents txtSifra As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblSifra As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblNC As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblKnjigSaldo As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblKnjigStanje As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblKnjigCijena As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblInvSaldo As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblMPC As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblPorez As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblVPC As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblMarza As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtNC As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtVPC As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtMarza As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents PrintGControl As DevExpress.XtraPrinting.PrintingSystem
+    Friend WithEvents PrintableComponentLink1 As DevExpress.XtraPrinting.PrintableComponentLink
+    Friend WithEvents lblInvStanje As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnServisExportDeklaracije As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnServisSpajanjeKolicina As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnServisExportDeklaracijeKol As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnSnimiIzgled As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SaveFD As SaveFileDialog
+    Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents cboGodina As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents colRMZ_OBRJED As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colOBRJEDNAZIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_VN As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_NALOG As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_DATNALOG As DevExpress.XtraGrid.Columns.GridColumn
+    Private WithEvents imageCollection1 As DevExpress.Utils.ImageCollection
+    Friend WithEvents cm_NewTemp As ToolStripMenuItem
+    Friend WithEvents cm_Brisi As ToolStripMenuItem
+    Friend WithEvents imlDoc As ImageList
+    Friend WithEvents ToolStripMenuItem1 As ToolStripSeparator
+    Friend WithEvents btnDefaultIzgled As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colART_KATBR As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_GRUPA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAGP_NAZIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_TARIFA As DevExpress.XtraGrid.Columns.GridColumn
+End Class

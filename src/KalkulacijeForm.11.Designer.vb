@@ -1,0 +1,54 @@
+Partial Class KalkulacijeForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents lbnDobavljac As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtDobavljac As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblDobavljac As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents deDatum As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lblDatum As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtBroj As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblBroj As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents btnOtkaziZag As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnSnimiZag As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents pnlSta As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents btnSnimiSta As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents lbnNaziv As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GCSta2 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GVSta2 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colRMS_ID2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_SIFRA2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_KATBR2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_NAZIV2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_JM2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_GRUPA2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_ULAZ2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_NC2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_MARZA2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_VPC2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_MPC2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_POPUSTPOS2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_POPUSTV2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_POREZ2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_ZAVISNI_NIV2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_FC2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_STATUS2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAGP_NAZIV2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_TARIFA2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnOtkaziSta As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmStavke As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cm_Raspolozivostartikla As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_PregledNabavke As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnSnimiIzgled As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnDefaultIzgled As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colRMZ_DATDOKPRATECI As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents ceNetoFaktVrijednost As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblNetoFaktVrijednost As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceNetoFaktVrijednostEUR As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblNetoFaktVrijednostEUR As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cePDVNE As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblPDVNE As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cePDVDA As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblPDVDA As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnKontoUlazniPDV As DevExpress.XtraEditors.LabelControl
+End Class

@@ -1,0 +1,56 @@
+Partial Class KalkulacijeForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents txtKontoUlazniPDV As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblKontoUlazniPDV As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblUpozorenje As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents colRMZ_STATVRIJEDNOST As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_PDVDA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_PDVNE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_FAKIZNOS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_FAKPOPUST As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_FC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_ZAVISNI_NIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_ULAZNV2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colKZ_TRO_ID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTRO_NAZIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colKZ_DOBAVLJAC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colP_NAZIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colKZ_DOK As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colKZ_DATDOK As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colKZ_PDVKNJIGA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colKZ_OSNOVICA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colKZ_PDV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colKZ_IZNOS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents rgVrstaUnosa As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents btnNoviZavisni As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents colKZ_KONTODOBAVLJACA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colKZ_KONTOOSNOVICA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colKZ_KONTOPDV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colKZ_VD As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colZAG_ID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents ceZapreminaUkupno As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblZapreminaUkupno As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceMasaUkupno As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblMasaUkupno As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnSnimiStaZatvori As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents lblKursInfo As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents memoInfoArtikla As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents comboInfoArtikla As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents lbbMPC As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbbVPC As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents colTRO_CARINA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTRO_OSNOVICA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents cm_Lokacije As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cm_SerBrStavke As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_LokacijeStavke As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents colRMZ_PRIMALAC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnPrintPrijemniList As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PopupPrint As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents btnPrintLabele As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnPrintUlazSpedicija As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnExportJedinicneDeklaracije As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnExportKolicinskeDeklaracije As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents subMenuImport As DevExpress.XtraBars.BarSubItem
+End Class

@@ -1,0 +1,53 @@
+Partial Class KontaBudzetForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents ceR12 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lbl12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceB12 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents ceR11 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lbl11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceB11 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents ceR10 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lbl10 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceB10 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents ceR09 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lbl09 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceB09 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents ceR08 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lbl08 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceB08 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents ceR07 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lbl07 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceB07 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents ceR06 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lbl06 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceB06 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents ceR05 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lbl05 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceB05 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents ceR04 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lbl04 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceB04 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblUkupno2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtTR As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtTB As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblUkupno As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblRebalans As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblBudget As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txt01 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtTT As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txt12 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txt11 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txt10 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txt09 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txt08 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txt07 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txt06 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txt05 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txt04 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txt03 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txt02 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblGodina As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnObrJed As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblObrJed As DevExpress.XtraEditors.LabelControl
+End Class

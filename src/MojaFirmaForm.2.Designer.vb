@@ -1,0 +1,62 @@
+Partial Class MojaFirmaForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents PictureFooter As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents PictureHeader As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents imgFooter As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents imgHeader As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents spinKolicina As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents spinCijena As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents spinNC As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents EmptySpaceItem1 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents ceDatumNaDokumentima As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ceNaloziSePrintaju As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents lblNaloziSePrintaju As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblDatumNaDokumentima As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents EmptySpaceItem2 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents txtRTF As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents lblRTF As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutFinansije As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents LookUpKupacFizickoBH As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LookUpKupacPravnoStr As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LookUpKupacPravnoBH As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents lblKupacPravnoBH As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblKupacPravnoStr As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblKupacFizickoBH As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LookUpIzlazniPDV As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LookUpKupacFizickoStr As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents lblKupacFizickoStr As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblIzlazniPDV As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtVisinaFooter As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtVisinaHeader As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblVisinaHeader As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblVisinaFooter As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lbnGenerickiPartner As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtGenerickiPartner As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lbnGenerickiPartnerA As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblGenerickiPartnerMaloprodaje As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents EmptySpaceItem3 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents LayoutNekretnine As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents LookUpUslugaLozUlje As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ComboHladjenjeVrstaCijene As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LookUpUslugaHladjenje As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ComboGrijanjeVrstaCijene As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LookUpUslugaGrijanje As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ComboToplaVodaVrstaCijene As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LookUpUslugaToplaVoda As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ComboPlinVrstaCijene As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LookUpUslugaPlin As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ComboVodaVrstaCijene As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LookUpUslugaVoda As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ComboStrujaVrstaCijene As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LookUpUslugaStruja As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LookUpUslugaRezijskitroskovi As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LookUpUslugaProstor As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents lblUslugaprostor As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblUslugaRezijskiTroskovi As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblUslugaStruja As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblStrujaVC As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblUslugaVoda As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblVodaVC As DevExpress.XtraLayout.LayoutControlItem
+
+End Class

@@ -1,0 +1,59 @@
+Partial Class NarudzbeDobavForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents cboGodina As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents SCC As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents GCZag As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GVZag As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colRMZ_ID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDOCFLAG As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents REP_ImageCombo1 As DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
+    Friend WithEvents colRMZ_SKLADISTE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_DOK As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_DATDOK As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_PARTNER As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPARTNERNAZIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_OBRJED As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colOBRJEDNAZIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_VD As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_KNJIZENO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_DDC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GCSta As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GVSta As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colRMS_ID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_SIFRA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_KATBR As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_NAZIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_JM As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_GRUPA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAGP_NAZIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_IZLAZ As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_NC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_MARZA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_VPC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_MPC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_IZLAZNV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_IZLAZVPV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_IZLAZMPV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_TARIFA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_POREZ As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_POPUSTPOS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnIzmjeniZaglavlje As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnPrint As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents btnServisi As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents btnIzlaz As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnIzmjeniStavku As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cm As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents imlDoc As System.Windows.Forms.ImageList
+    Friend WithEvents cm_view As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cm_new As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_newTemp As System.Windows.Forms.ToolStripMenuItem
+
+End Class

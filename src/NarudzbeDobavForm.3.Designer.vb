@@ -1,0 +1,53 @@
+Partial Class NarudzbeDobavForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents cm_brisi As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PopupServisi As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents btnSnimiIzgled As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnVratiDefaultIzgled As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents pnlZag As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents lblOrderDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents deOrderDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lbnDobavljac As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtDobavljac As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblDobavljac As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnOtkaziZag As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnSnimiZag As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents lblNapomena As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtNapomena As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents lblBroj As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblDatum As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtBroj As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents deDatum As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LookUpSkladista As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents lblSkladiste As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LookUpValuta As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents lblValuta As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblOrderNo As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtOrderNo As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents colRMZ_VALUTA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_DOKPRATECI As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_DATDOKPRATECI As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents PopupSnimiSta As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents btnSnimiStaZatvori As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents pnlSta As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents lblPotvrdjeno As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cePotvrdjeno As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblIznosKM As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceIznosKM As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblDodatniOpis As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtDodatniOpis As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents chkKolicina As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ceCijenaValuta As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents btnSnimiSta As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents lblCijenaValuta As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblIznosValuta As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblCijenaKM As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblKolicina As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceKolicina As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents txtSifra As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblSifra As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnSifra As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnOtkaziSta As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ceIznosValuta As DevExpress.XtraEditors.CalcEdit
+End Class

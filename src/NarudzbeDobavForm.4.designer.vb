@@ -1,0 +1,54 @@
+Partial Class NarudzbeDobavForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents ceCijenaKM As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblKursValuta As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceKursValuta As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents btnNovaStavka As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents PopupNovaStavka As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents btnNovaStavkaWizard As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colRMS_POS_UDIOZAVODA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnAutoNarudzbe As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnPotvrdaKolicina As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnUnosKaoPrimka As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PopupPrint As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents btnPrintKaoPrimka As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents lblTender As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblPrebaciUnos As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents colRMS_FC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnIzPomocnih As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GCBar As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GVBarKodovi As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colART_BARKOD As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_BARKODOPIS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnPrintSaOpisom As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnPrintZbirno As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents lblReklamirano As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceReklamirano As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents btnPrintReklamacija As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colRMS_ZAVISNI_NIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnNaruzbaDoMax As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnPrintZapremina As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GLETenderi As DevExpress.XtraEditors.GridLookUpEdit
+    Friend WithEvents GridLookUpEdit1View As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colVM As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDM As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colUgovorDatum As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_REAL_UGOVORID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents PopupNovoZaglavlje As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents btnNovoZagWizard As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnNovoZaglavlje As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents colRMZ_NARUDZBA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents lblVezaNarKupca As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtVezaNarKupca As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents colRMZ_OTAC_ID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_POS_SMJENA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_UNESENIBARKOD As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_NAPOMENA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents cboStatusIsporuke As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents lblStatusIsporuke As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents colRMZ_ISPORUKA_STATUS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents ProgresStanjaCjen As DevExpress.XtraWaitForm.ProgressPanel
+    Friend WithEvents lblUpozorenje As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblUpozorenjeArtikla As DevExpress.XtraEditors.LabelControl
+End Class

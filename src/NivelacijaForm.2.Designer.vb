@@ -1,0 +1,62 @@
+Partial Class NivelacijaForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents btnOtkaziZag As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents lblDatum As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnSnimiZag As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents deDatum As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents txtBroj As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblBroj As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtNapomena As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents lblNapomena As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents btnOtkaziSta As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnSnimiSta As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents colRMS_MPC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_ULAZMPV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents PictureEdit2 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents colRMZ_NALOG As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents lbnSifra As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtSifra As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblSifra As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblNovaCijena As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceNovaCijena As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblNC As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblNivelacija As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblNivelacijaPorez As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblNivelacijaMarza As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblKnjigSaldo As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblKnjigCijena As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblPorez As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblVPC As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblMarza As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtNC As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtTarifa As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPorezPos As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPorez As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtVPC As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtMarza As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtNivelacija As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtNivelacijaPorez As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtNivelacijaMarza As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtKnjigSaldo As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtKnjigCijena As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents PrintGControl As DevExpress.XtraPrinting.PrintingSystem
+    Friend WithEvents PrintableComponentLink1 As DevExpress.XtraPrinting.PrintableComponentLink
+    Friend WithEvents lblKnjigStanje As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtKnjigStanje As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents btnSnimiIzgled As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents cboGodina As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents colRMZ_DATNALOG As DevExpress.XtraGrid.Columns.GridColumn
+
+    Private WithEvents imageCollection1 As DevExpress.Utils.ImageCollection
+    Friend WithEvents imlDoc As System.Windows.Forms.ImageList
+    Friend WithEvents cm_NewTemp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_Crta As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cm_Brisi As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents colART_KATBR As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_GRUPA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAGP_NAZIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_TARIFA As DevExpress.XtraGrid.Columns.GridColumn
+End Class

@@ -1,0 +1,54 @@
+Partial Class NormativiForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents pnlDole As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents btnServisi As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents btnIzlaz As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnNovaStavka As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnIzmjeniStavku As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SCC As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents GCZag As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GVZag As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colNOZ_ID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents Rep_ImageCombo As DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
+    Friend WithEvents colNOZ_SIFRA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colNOZ_KOLICINA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colNOZ_VRSTA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnIzmjeniZaglavlje As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GCSta As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GVSta As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colNOS_ID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colNOS_SIFRA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_KATBR As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_NAZIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_JM As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_GRUPA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colNOS_KOL As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colNOS_VRSTASTAVKE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAGP_NAZIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents pnlSta As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents btnSnimiSta As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents lblKolicina As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtSifra As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblSifra As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnNaziv As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnOtkaziSta As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ceKolicina As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents pnlZag As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents lblKolicina2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblSifra2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents btnOtkaziZag As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnSnimiZag As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents colART_NAZIV2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colNOZ_AKTIVNO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_JM2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnNovoZaglavlje As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents PopupServisi As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents btnSnimiIzgled As DevExpress.XtraBars.BarButtonItem
+End Class

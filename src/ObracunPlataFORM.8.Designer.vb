@@ -1,0 +1,57 @@
+Partial Class ObracunPlataForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents cePLZ_FOND As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents cePLZ_DIO As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents colPLZ_ENTITET As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colMJESEC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents txtPLZ_GODINA As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblPLZ_GODINA As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents colPLZ_IDzag As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colENTITET As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRADNIK As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPLS_BENEFICIRANISTAZ As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPLS_PIOR_POSTO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPLS_ZDRR_POSTO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPLS_NEZR_POSTO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPLS_POR_POSTO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPLS_DJER_POSTO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPLS_DJER_IZNOS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPLS_DATUM_VRIJEME As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPLS_VRSTAISPLATE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPLS_DOPRINOSIR As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents cboVrstaIsplate As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents lblPLZ_DJER_POSTO As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cePLZ_DJER_POSTO As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents colPLS_KOEFPLATE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPLS_DODATNIKOEF As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPLS_MR_GOD As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPLS_MR_KOEF As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GCDodavanjeRadnika As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents btnOtkaziDodavanjeRadnika As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GroupControlFinNalog As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents btnOtkaziFinNalog As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GroupControlNaknade As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents btnSnimiNaknade As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnOtkaziNaknade As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ceIznosNaknade As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblIznosNaknade As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LookUpNaknade As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents lblTIPNaknade As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblTrosakZaposleni As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblTroskovi As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtTrosakZDRR As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtTrosakPIOR As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtTrosakNEZR As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtTrosakDJE As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtObavezaDJE As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblDjecijaZastita As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ToolTipController1 As DevExpress.Utils.ToolTipController
+    Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents comboOpcije As DevExpress.XtraEditors.ImageComboBoxEdit
+    Friend WithEvents imgList As System.Windows.Forms.ImageList
+    Friend WithEvents GroupControlDatumIsplate As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents btnSnimiDatumIsplate As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnOtkaziDatumIspate As DevExpress.XtraEditors.SimpleButton
+End Class

@@ -1,0 +1,56 @@
+Partial Class ObracunPlataForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents scGlavni As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents GCSta As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GVSta As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents btnIzmjeniStavku As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnIzlaz As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents colPLS_ID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPLZ_ID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPLS_RADNIK As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnNovoZaglavlje As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents gcObracuni As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GVObracuni As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colPLZ_GODINA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPLZ_MJESEC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnIzmjeniZaglavlje As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents colPLS_MR_IZNOS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPLS_NETO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPLS_SATI As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPLS_PIOR_IZNOS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPLS_ZDRR_IZNOS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPLS_NEZR_IZNOS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPLS_BRUTO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPLS_POR_IZNOS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPLS_OBUSTAVE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPLS_DODACI As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPLS_CASH As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPLS_LICNI_KOEF_ODBITKA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPLS_OPOREZIVI_DOHODAK As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPLS_OSOBNI_ODBITAK As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents pnlZAG As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents lblPLZ_VrstaIsplate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtPLZ_DATUMISPLATE As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblPLZ_DATUMISPLATE As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblPLZ_LICNI_ODBITAK As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblPLZ_POREZV_POSTO As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblPLZ_POREZN_POSTO As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblPLZ_POREZ_POSTO As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblPLZ_NEZR_POSTO As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblPLZ_PIOR_POSTO As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblPLZ_ZDRR_POSTO As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblPLZ_OSNOV As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblPLZ_FOND As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblPLZ_DIO As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblPLZ_MJESEC As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblStopePorezaIDoprinosa As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblNaTeretZaposlenog As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblNaTeretFirme As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents pcKnjizenje As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents txtTrosakVODA As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtObavezaVODA As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtTrosakNEPOG As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtObavezaNEPOG As DevExpress.XtraEditors.TextEdit
+End Class

@@ -1,0 +1,51 @@
+Partial Class ObracunPlataForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents txtTrosakPOREZ As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtObavezaPOREZ As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtTrosakNEZF As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtObavezaNEZ As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtTrosakZDRF As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtObavezaZDR As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtTrosakPIOF As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtObavezaPIO As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtObavezaOBUST As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtTrosakNETO As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtObavezaNETO As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents btnKreiraj As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents lblNakVODAST As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblNakNEPST As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblPOREZST As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblNEZST As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblZdrST As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblPIOST As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblObustaveST As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblTrosakFirma As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblObaveza As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblNazivobaveze As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblDefkonta As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblNetoST As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnDodajZaposlene As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents gcDodajRadnike As DevExpress.XtraGrid.GridControl
+    Friend WithEvents gvDodajRadnike As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents btnSnimiZaglavlje As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnOtkaziZaglavlje As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents rgEntiteti As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents colPLZ_DIO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents rgChecks As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents colP_SIFRA_Vratiti As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents lookupPLZ_MJESEC As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents btnPrint As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents colP_NAZIV_Vratiti As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents cePLZ_POREZV_POSTO As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents cePLZ_POREZN_POSTO As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents cePLZ_POREZ_POSTO As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents cePLZ_NEZF_POSTO As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents cePLZ_NEZR_POSTO As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents cePLZ_PIOF_POSTO As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents cePLZ_PIOR_POSTO As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents cePLZ_ZDRF_POSTO As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents cePLZ_ZDRR_POSTO As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents cePLZ_LICNI_ODBITAK As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents cePLZ_OSNOV As DevExpress.XtraEditors.CalcEdit
+End Class

@@ -1,0 +1,55 @@
+Partial Class ObracunPlataForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents lblDatumIsplate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents deDatumIsplate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents colPLZ_DATUMISPLATE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPLS_PIO_DOD_IZNOS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents lblDatumNaloga As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents deDatumNaloga As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents OpenFD As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents GroupControlImportXML As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents txtImportXML As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblimportXML As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnSnimiImportXML As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnotkaziImportXML As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnBrowseXML As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents rgIzborImportXML As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents SaveFD As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents txtTrosakKomore As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtObavezaKomore As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtTrosakInvalidi As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtObavezaInvalidi As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblKomore As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblInvalidi As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cePLZ_KOM_IZNOS As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblPLZ_KOM_IZNOS As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cePLZ_INVAL_IZNOS As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblPLZ_INVAL_IZNOS As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents rgNaknadeVrste As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents LookUpObrJed As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents cePLZ_KOM_IZNOS2 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblKomore2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtTrosakKomore2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtObavezaKomore2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cm_Sta As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cm_email As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_print As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintGControl As DevExpress.XtraPrinting.PrintingSystem
+    Friend WithEvents PrintableComponentLink1 As DevExpress.XtraPrinting.PrintableComponentLink
+    Friend WithEvents chkPoRadiku As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GroupControlOsnovice As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents rgOsnoviceVrste As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents btnSnimiOsnovice As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnOtkaziOsnovice As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ceIznosOsnovice As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblOsnoviceIznos As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblOsnovice As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LookUpOsnovice As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents chkSnimiSamoZaglavlje As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents btnPosto As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents colJMBG As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents cePLZ_SUME As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents cePLZ_TURISTICKE As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents cePLZ_DOBIT As DevExpress.XtraEditors.CalcEdit
+End Class

@@ -1,0 +1,53 @@
+Partial Class Obrazac1450Form
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents lblTIP As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnIzlaz As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnPrintaj As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnBrisi As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnIzmjeni As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnNovi As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents xTC As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents xTP1 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents lblTipKonta As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblNaziv2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents t01B As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblNaziv As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents t01A As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblNalogodavac As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cboOpcije As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GControl As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents col04BR As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents col01A As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents col02A As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents t01BR As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents t01REF As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents t01TEL As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents t02BRA As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents t02BRB As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents t03BR As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents t02C As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents t02B As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents t02A As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lbl04BR As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents t04BR As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents t07C As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents t07B As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents t07A As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents t06B As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents t06A As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents t05C As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents t05B As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents t05A As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents t09A As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl10 As DevExpress.XtraEditors.LabelControl
+End Class

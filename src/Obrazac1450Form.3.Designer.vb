@@ -1,0 +1,53 @@
+Partial Class Obrazac1450Form
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents t08B As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents t08A As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents t11BR As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl14 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents t10B As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl13 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents t10A As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents t09D As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents t09C As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents t09B As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl15 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl20 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl19 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl18 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl17 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl16 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents t12G As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents t12F As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents t12E As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents t12D As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents t12C As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents t12B As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents t12A As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents t13F1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents t13E1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents t13D1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents t13C1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents t13B1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents t13A1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl26 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl25 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl24 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl23 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl22 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl21 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents t13F2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents t13E2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents t13D2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents t13C2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents t13B2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents t13A2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents t14B As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl28 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents t14A As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents LabelControl27 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents col05C As DevExpress.XtraGrid.Columns.GridColumn
+End Class

@@ -1,0 +1,49 @@
+Partial Class OstaliForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents cm_Kopiranje As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ceVPC As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents BarStaticItem1 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents cm_SerBr As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_Lokacije As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_UCD As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmStavke As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cm_SerBrStavke As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_LokacijeStavke As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_UCDStavke As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnNovoZaglavlje As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents pnlZag As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents txtPodVD As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblPodVD As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnObrJed As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtObrJed As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblObrJed As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblNapomena As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtNapomena As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents lblDatum As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents deDatum As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents txtBroj As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblBroj As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtTipDok As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblTipDok As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnOtkaziZag As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnSnimiZag As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnExportJedinicneDeklaracije As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnExportKolicinskeDeklaracije As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnServisRascjepaDefinicija As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnServisTransformacija As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnServisRascjepaProdaja As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnPrintLabele As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents txtTKM As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblTKM As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents colRMZ_TKM As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cm_TKM As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lbnDobavljac As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtDobavljac As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblDobavljac As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents colRMZ_PARTNER As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPartnerNaziv As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents ToolTipController1 As DevExpress.Utils.ToolTipController
+    Friend WithEvents lblKontoPar As DevExpress.XtraEditors.LabelControl
+End Class

@@ -1,0 +1,52 @@
+Partial Class OstaliForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents btnRevalorizacija As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnKontrolaCijena As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cm_KontrolaCijena As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnIzPomocnih As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colRMS_UNESENIBARKOD As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents cm_RokoviStavke As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_provjeraPomocneEvidencije As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_Rokovi As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents colRMS_ROK As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents lblRokTrajanja As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents deRokTrajanja As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents btnKaoIzlaz As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents lblIzlaz As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtIzlazPorez As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtIzlazVPV As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtIzlazMarza As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ceIzlaz As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents ceIzlazNV As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents ceIzlazMPV As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents colRMS_IZLAZ As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_IZLAZNV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_IZLAZMPV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnKaoUlaz As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colRMS_POS_UDIOZAVODA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnPrintSkartPoUCD As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colART_CARINSKATARIFA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_OTACID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_FC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colULAZMPV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIZLAZMPV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents PrintGControl As DevExpress.XtraPrinting.PrintingSystem
+    Friend WithEvents PrintableComponentLink1 As DevExpress.XtraPrinting.PrintableComponentLink
+    Friend WithEvents btnPrintajPopis As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colULAZNV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIZLAZNV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnUskladjenjeRokova As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnAutoSizeForme As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnPovratDobavljacu As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnPovratDobavljacuBarkod As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents subMenuImport As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents btnImportExcel As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnKaoIzlaz2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colRMS_ULAZMARZAV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_ULAZPOREZV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_NAPOMENA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents lblKol As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblMPV As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblPorezV As DevExpress.XtraEditors.LabelControl
+End Class

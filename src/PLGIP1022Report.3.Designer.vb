@@ -1,0 +1,4 @@
+Partial Class PLGIP1022Report
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class PLPojedninacniReport
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class

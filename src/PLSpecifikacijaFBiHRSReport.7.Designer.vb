@@ -1,0 +1,4 @@
+Partial Class PLSpecifikacijaFBiHRSReport
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class PLSpecifikacijaVlasnikReport
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class

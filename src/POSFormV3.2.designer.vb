@@ -1,0 +1,54 @@
+Partial Class POSFormV3
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents RibbonControl1 As DevExpress.XtraBars.Ribbon.RibbonControl
+    Friend WithEvents rpPOS As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents rpgRacuni As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents barBtnIzmjeni As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barbtnParametri As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barbtnPrint As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barbtnReklamirani As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barbtnArtikalInfo As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barbtnTestPrintera As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barbtnPresjekStanja As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barbtnDnevniIzvjestaj As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barbtnUMemoriju As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barbtnIzMemorije As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barbtnNefiskalni As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ImagesLarge As System.Windows.Forms.ImageList
+    Friend WithEvents ImagesSmall As System.Windows.Forms.ImageList
+    Friend WithEvents barbtnPredracuni As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barbtnPoslovodja As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barbtnRazmjena As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barbtnUplateKredita As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GCC As DevExpress.XtraGrid.GridControl
+    Friend WithEvents AdvGridView As DevExpress.XtraGrid.Views.BandedGrid.AdvBandedGridView
+    Friend WithEvents colRMS_ID As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colRMZ_ID As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colRMS_SIFRA As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colART_KATBR As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colART_NAZIV As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colRMS_IZLAZ As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colRMS_NC As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colRMS_MARZA As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colRMS_VPC As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colRMS_POREZ As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colRMS_MPC As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colRMS_IZLAZNV As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colRMS_IZLAZMARZAV As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colRMS_IZLAZVPV As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colRMS_IZLAZPOREZV As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colRMS_IZLAZMPV As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colRMS_POPUSTPOS As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colRMS_TARIFA As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colRMS_POREZPOS As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colRMS_POPUSTV As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colRMS_POPUSTOPIS As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colRMS_POPUSTRACUNICA As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colART_POS_PLUKASE As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colART_JM As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colRMS_UNESENIBARKOD As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colRMS_POS_PRINTORDER As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colRMS_POS_UDIOZAVODA As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colRMS_SERBR As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+End Class

@@ -1,0 +1,57 @@
+Partial Class PartneriForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents colP_MAKSIMALNIDUG As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colP_DOGOVORENAKAMATA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colP_UPOZORENJE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colP_Aktivno As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colG_GRADIME As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colOJ_NAZIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCentralaKupca As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents pnl As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LayoutControl1 As DevExpress.XtraLayout.LayoutControl
+    Friend WithEvents LayoutControlGroup1 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents txtZIP As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtNaziv As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtAdresa As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtJIB As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtSifra As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents btnPromjenaSifre As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents lblSifra As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents cmdPromjenaSifre As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblAdresa As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblJIB As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblNaziv As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblZIP As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtFax As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtTelefon As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LookUpGrad As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents lblGrad As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblTelefon As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblFax As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtMobitel As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblMobitel As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtEmail As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblEmail As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtWeb As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TabbedControlGroup1 As DevExpress.XtraLayout.TabbedControlGroup
+    Friend WithEvents LayoutKontakti As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents lblWeb As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents SimpleSeparator1 As DevExpress.XtraLayout.SimpleSeparator
+    Friend WithEvents LayoutFinansije As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents ceZaposleni As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents cePravno As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ceFizicko As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents PartneriPravnaLica As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents PartneriFizickaLica As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents PartneriZaposleni As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtKontakt As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDirektor As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblDirektor As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblKontakt As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtPIB As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtSud As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblSud As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblPib_lk As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtBanka2 As DevExpress.XtraEditors.TextEdit
+End Class

@@ -1,0 +1,57 @@
+Partial Class PartneriForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents txtRacun1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtRacun2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblBanka1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblBanka2 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblRacun1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblRacun2 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents EmptySpaceItem2 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents ceUPDVSistemu As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ceZabraniFakturisanje As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LookUpKUF As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LookUpKIF As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents lblKIF As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblKUF As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ZabraniFakturisanje As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents UPDVSistemu As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtCentralaKupca As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblCentralaKupca As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutPlate As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents EmptySpaceItem1 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents txtNapomena As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents lblZanimanje As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblStrucnaSprema As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblRadnoMjesto As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblOdjel As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblNapomena As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtZdravstveniBroj As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblZdravstveniBroj As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblMjestoIsplate As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtTekuciRacun As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblTekuciRacun As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblKoeficijent As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblDodatniKoeficijent As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblkoefLicnogodbitka As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblGodineStaza As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblKoeficijentMinulog As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents CEVlasnik As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents VlasnikDA As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblDatumDolaska As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblDatumOdlaska As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblPromjenaGodinaStaza As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblDatumRodjenja As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LookUpWebPartner As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents lblWebPartner As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtDrugaValuta As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblDrugaValuta As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LookUpObrJed As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents lblObrJed As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtWebPassword As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblWebPassword As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ceAktivno As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents Aktivno As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtUpozorenje As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblUpozorenje As DevExpress.XtraLayout.LayoutControlItem
+End Class

@@ -1,0 +1,62 @@
+Partial Class PartneriForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents crdP_MOB As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents crdP_TIP As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents crdP_TIPPARTNERA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents crdP_TIPNAZIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents crdDrzavaPartnera As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents crdP_PDVKNJIGAKIF As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents crdP_PDVKNJIGAKUF As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents crdP_USISTEMUPDV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents crdP_UPOZORENJE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents crdP_ULICA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents crdP_ZIP As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents crdP_PIB_LK As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents crdP_JIB As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents txtRang As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblRang As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents colP_RANG As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colP_RACUNISPLATE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents MRURacunPosiljaoca As DevExpress.XtraEditors.MRUEdit
+    Friend WithEvents lblRacunPosiljaoca As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents crdP_ISZABRANJENEFAKTURE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents cboVrstaMaxDuga As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents lblVrstaMaxDuga As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtBarKodPartnera As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblBarKodPartnera As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents colP_BARKOD As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents deMaxDugVrijediOd As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lblMaxDugVrijediOd As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblObjasnjenjeMaxDugText As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblObjasnjenjeMaxDugVrijediOd As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents colP_MAXDUGTIP As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colK_KANTON As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDrzavaIme As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents ceLongitude As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents ceLatitude As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents cePovrsinaObjekta As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents ceSatiRada As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblPovrsinaObjekta As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblLatitude As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblLongitude As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblSatiRada As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents colP_SATIRADA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colP_POVRSINA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colP_LATITUDE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colP_LONGITUDE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents crdP_DOGOVORENIDPO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents LayoutEvidencija As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents LayoutDokumentacija As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents txtMjestoRodjenja As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblMjestoRodjenja As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtDozvolaBoravka As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblDozvolaBoravka As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtBrojDatumUgovora As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblBrojDatumUgovora As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtBrojDatumUgovoraP As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblBrojDatumUgovoraP As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtProbniVrijeme As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtRadVrsta As DevExpress.XtraEditors.TextEdit
+
+End Class

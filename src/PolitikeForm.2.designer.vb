@@ -1,0 +1,56 @@
+Partial Class PolitikeForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents cboOpcije As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GControl As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colPolitikaID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colNaziv As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTipPartnera As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPartner As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colProizvodjac As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnIzlaz As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnPrintaj As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnNovi As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents colGrupa As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSifra As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colVP As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colMP As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPRO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPrioritet As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colVrijediOD As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colVrijediDO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents xTC As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents xTP1 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents POL_VP_2 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents ceAktivno As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents lblVP As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents POL_NAZIV_2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblNaziv As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblTipPartnera As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents POL_TIPPARTNERA_2 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents lbnSifra As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblSifra As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents POL_SIFRA_2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblGrupa As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents POL_GRUPA_2 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents lbnProizvodjac As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblProizvodjac As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents POL_PROIZVODJAC_2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lbnPartner As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblPartner As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents POL_PARTNER_2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents POL_PRO_2 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblPRO As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents POL_MP_2 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblMP As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblVrijediDO As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblVrijediOD As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents POL_VRIJEDIDO_2 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents POL_VRIJEDIOD_2 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lblPrioritet As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents POL_PRIORITET_2 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents PrintGControl As DevExpress.XtraPrinting.PrintingSystem
+    Friend WithEvents PrintableComponentLink1 As DevExpress.XtraPrinting.PrintableComponentLink
+End Class

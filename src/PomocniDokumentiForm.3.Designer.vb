@@ -1,0 +1,55 @@
+Partial Class PomocniDokumentiForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents lbnPartner As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtPartner As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblPartner As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnObrJed As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtObrJed As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblObrJed As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtBarKod As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblUneseniBarkod As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents PopupServisi As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents PopupSnimiSta As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents btnSnimiStaZatvori As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnSnimiIzgled As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnDefaultIzgled As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colPZ_NAPOMENA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents PrintGControl As DevExpress.XtraPrinting.PrintingSystem
+    Friend WithEvents PrintableComponentLink1 As DevExpress.XtraPrinting.PrintableComponentLink
+    Friend WithEvents btnProvjeraArtikala As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents cboGodina As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents btnDodajPostojecemArtiklu As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnPrint As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents PopupPrint As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents btnLabelePrint As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents CM As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cm_RaspolozivostSvih As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmStavke As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cm_RaspolozivostArtikla As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BarCheckItem1 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnUnosBezProvjereSifre As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents imlDoc As System.Windows.Forms.ImageList
+    Friend WithEvents lblCode128 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtCode128 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GCSkladista As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GVSkladista As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colSKLADISTE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colStanje As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colUlazi As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPREDRACUNI As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIZLAZI As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRASPOLOZIVO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPREUZETO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPZ_STATUS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents ceStatus As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents btnImportCSV As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnServisRaspodjeleLagera As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnDeklaracijeExportCSV As DevExpress.XtraBars.BarButtonItem
+End Class

@@ -1,0 +1,57 @@
+Partial Class PrijenosniceForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents lblNapomena As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtNapomena As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents GCCijene As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents pnlSta As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents btnOtkaziSta As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnSnimiSta As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents lbnSifra As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblSifra As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtSifra As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblKolicina As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceKolicina As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblDodatniOpis As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtDodatniOpis As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblNa As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblSa As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtMPV2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPorV2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtVPV2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtMV2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtMPC2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPorez2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtVPC2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtMarza2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtNV2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtNC2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtMPV1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPorV1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtVPV1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtMV1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtMPC1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPorez1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtVPC1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtMarza1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtNV1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtNC1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblCijenaSa As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblPorez As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblCijenaBez As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblMarza As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblNC As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtPorezPos As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtTarifa As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblTarifa As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SCC As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents GCZag As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GVZag As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GCSta As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GVSta As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents lblSoba As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtSoba As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents colRMZ_ISPORUKA_NACIN As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents myBarManager As DevExpress.XtraBars.BarManager
+    Friend WithEvents btnServisPraznjenjePolaznog As DevExpress.XtraBars.BarButtonItem
+End Class

@@ -1,0 +1,53 @@
+Partial Class PrijenosniceForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents cm_LokacijeStavke As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents rgVrstaCijena As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents colX As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcStanja As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents ProgressStanja As DevExpress.XtraWaitForm.ProgressPanel
+    Friend WithEvents lbnTekuceStanje1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnKnjigStanje1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblTekuceStanje1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblKnjigStanje1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnTekuceStanje2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnKnjigStanje2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblTekuceStanje2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblKnjigStanje2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents colRMS_OTACID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents lblInfoVracanje As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkKolicina As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents lblNaSklad As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblSaSklad As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblZavisni As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblFC As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtZavisniV2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtZavisni2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtFV2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtFC2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents btnNovoZaglavlje As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cm_UCDStavke As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PopupPrint As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents btnPrintKalkulacijaPrijenosnica As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnPrintOtpremnicaPrijenosnica As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnPrintOtpremnicaPrijenosnicaCijene As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnPrintLabele As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnExportKolicinskeDeklaracije As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnKontrolaCijena As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents txtTKM As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblTKM As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents colRMZ_TKM As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents cm_TKM As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents colKZ_OSNOVICA_CARINA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colKZ_KONTOPDVKUF As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colKZ_KONTOCARINAKUF As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colKZ_SPEDITERPLACA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents cm_KontrolaCijena As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnPrintOtpremnicaBarkodovi As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cm_Reknjizenje As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnPrijenosniceIzPomocnih As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colRMS_UNESENIBARKOD As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnServisiMobilniCitaci As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnPrijenosniceBarKod As DevExpress.XtraBars.BarButtonItem
+End Class

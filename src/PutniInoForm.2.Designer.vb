@@ -1,0 +1,56 @@
+Partial Class PutniInoForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents lblTIP As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents btnIzlaz As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnBrisi As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnIzmjeni As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnNovi As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GControl As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents PrintGControl As DevExpress.XtraPrinting.PrintingSystem
+    Friend WithEvents PrintableComponent1 As DevExpress.XtraPrinting.PrintableComponentLink
+    Friend WithEvents colPI_GODINA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPI_BROJ As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPI_GOSP As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPI_KOJI As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPI_IMA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPI_POSLU As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPI_NAPUTDAN As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPI_NAPUTSATI As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPI_TRAJATI As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPI_PRAVAC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPI_PREVOZ As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPI_OBEZBJEDENI As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPI_DNEVNICA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPI_DNEVNICA2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPI_VAL1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPI_IZNOS1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPI_VAL2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPI_IZNOS2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPI_VAL3 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPI_IZNOS3 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPI_VAL4 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPI_IZNOS4 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPI_DANA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents coldatum_vrijeme As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents xTC As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents xTP1 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents txtPI_PREVOZ As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPI_PRAVAC As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPI_TRAJATI As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPI_POSLU As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPI_IMA As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPI_KOJI As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPI_GOSP As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPI_BROJ As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPI_NAPUTDAN As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents xtp2 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents txtPI_OBEZBJEDENI As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPI_DNEVNICA2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblPI_DNEVNICA2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtPI_DNEVNICA As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblPI_DNEVNICA As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblIsplaceno As DevExpress.XtraEditors.LabelControl
+End Class

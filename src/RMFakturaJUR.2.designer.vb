@@ -1,0 +1,75 @@
+Imports DevExpress.XtraPrinting
+
+Partial Class RMFakturaJUR
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+    Friend WithEvents Detail As DevExpress.XtraReports.UI.DetailBand
+    Friend WithEvents TopMargin As DevExpress.XtraReports.UI.TopMarginBand
+    Friend WithEvents BottomMargin As DevExpress.XtraReports.UI.BottomMarginBand
+    Friend WithEvents fldSIFRA As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents RmIzvjestaji1 As RMIzvjestaji
+    Friend WithEvents fldNAZIV As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents fldJM As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents fldCIJENABEZ As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents fldKOL As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents fldIZNOSBEZ As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents fldPOREZ As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents fldCIJENAPOPUSTBEZ As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblSIFRA As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblNAZIV As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents GHFaktura As DevExpress.XtraReports.UI.GroupHeaderBand
+    Friend WithEvents XrLabel1 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblFaktura As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents GHNaslovi As DevExpress.XtraReports.UI.GroupHeaderBand
+    Friend WithEvents XrPageInfo1 As DevExpress.XtraReports.UI.XRPageInfo
+    Friend WithEvents GHPredefinisano As DevExpress.XtraReports.UI.GroupHeaderBand
+    Friend WithEvents lblFirmaNaziv As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblFirmaZipGrad As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblFirmaAdresa As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblFirmaTel As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblFirmaJIB As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblFirmaWWW As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblFirmaEMail As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblFirmaSud As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel7 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel6 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblKupac As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel5 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel3 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel2 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents GFNaslovi As DevExpress.XtraReports.UI.GroupFooterBand
+    Friend WithEvents GHLogo As DevExpress.XtraReports.UI.GroupHeaderBand
+    Friend WithEvents GHGrupa As DevExpress.XtraReports.UI.GroupHeaderBand
+    Friend WithEvents fldGrupa As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblKOL As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblJM As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblPOPUST As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblCIJENABEZ As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblPOREZ As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblCIJENAPOPUSTBEZ As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblIZNOSBEZ As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents sumIZNOSBEZ As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents sumIZNOSSA As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents sumPDV As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lbsIZNOSSA As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lbsPOREZ As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lbsIZNOSBEZ As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents PBTop As DevExpress.XtraReports.UI.XRPictureBox
+    Friend WithEvents lblRacun1 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrPanel1 As DevExpress.XtraReports.UI.XRPanel
+    Friend WithEvents XrLabel9 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblPrimalac As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents GHRTF As DevExpress.XtraReports.UI.GroupHeaderBand
+    Friend WithEvents fldRTF As DevExpress.XtraReports.UI.XRRichText
+    Friend WithEvents lblARTIKAL As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel8 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblCijenaBezCijena As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents fldPopust As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblPreuzeo As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblOvlastena As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblFakturirao As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblOvlastena2 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblFakturirao2 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblKorisnik As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel11 As DevExpress.XtraReports.UI.XRLabel
+End Class

@@ -1,0 +1,72 @@
+Imports System.Drawing.Printing
+Partial Class RMFakturaUCD
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+    Friend WithEvents lblDPO As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblDatum As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblDatumOtpremnice As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblOtpremnica As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents GFGrupa As DevExpress.XtraReports.UI.GroupFooterBand
+    Friend WithEvents GFFaktura As DevExpress.XtraReports.UI.GroupFooterBand
+    Friend WithEvents fldRBr As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblRBr As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents DetailReport As DevExpress.XtraReports.UI.DetailReportBand
+    Friend WithEvents Detail1 As DevExpress.XtraReports.UI.DetailBand
+    Friend WithEvents XrLabel15 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents fldValuta As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents fldNapomena As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblOsnovica As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblPNB As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents fldOsnovica As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents fldPNB As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents sumUplata As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lbsUplata As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents sumZaPlatiti As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lbsZaPlatiti As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblFiskalni As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel16 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel14 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblPrelevman As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblTrosarina As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblZapremina As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblMasa As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents sumPrelevman As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents sumTrosarina As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents sumMasa As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents sumZapremina As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel4 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents sumMasaBruto As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel17 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel19 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel20 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblPorezIznos As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel21 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents sumZaokruzenje As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lbsZaokruzenje As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents sumIZNOSBEZStavke As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents pnlZag As DevExpress.XtraReports.UI.XRPanel
+    Friend WithEvents XrLabel23 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel22 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel24 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel18 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblOznaka As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents GFLogo As DevExpress.XtraReports.UI.GroupFooterBand
+    Friend WithEvents PBBottom As DevExpress.XtraReports.UI.XRPictureBox
+    Friend WithEvents XrLabel25 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel27 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel26 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblVrUgMat As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblVrUgUsl As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents fldVrijednostMaterijala As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents fldVrijednostUsluge As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblVrFakture As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents fldUkupnoFaktura As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblPaketa As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents fldPaketa As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblFirmaPIB As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel32 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel31 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents fldSumIznosGrupa As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents fldSumCijenaGrupa As DevExpress.XtraReports.UI.XRLabel
+
+End Class

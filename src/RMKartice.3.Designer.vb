@@ -1,0 +1,4 @@
+Partial Class RMKartice
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class RMKarticeRobeRpt
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class

@@ -1,0 +1,115 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class RMKarticeRobeRpt
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+    'Required by the Report Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents Detalji As DevExpress.XtraReports.UI.DetailBand
+    Friend WithEvents TopMargin As DevExpress.XtraReports.UI.TopMarginBand
+    Friend WithEvents BottomMargin As DevExpress.XtraReports.UI.BottomMarginBand
+    Friend WithEvents RmIzvjestaji1 As RMIzvjestaji
+    Friend WithEvents ReportHeader As DevExpress.XtraReports.UI.ReportHeaderBand
+    Friend WithEvents PageFooter As DevExpress.XtraReports.UI.PageFooterBand
+    Friend WithEvents ReportFooter As DevExpress.XtraReports.UI.ReportFooterBand
+    Friend WithEvents GHGrupa As DevExpress.XtraReports.UI.GroupHeaderBand
+    Friend WithEvents GHKat As DevExpress.XtraReports.UI.GroupHeaderBand
+    Friend WithEvents GHSifra As DevExpress.XtraReports.UI.GroupHeaderBand
+    Friend WithEvents PageHeader As DevExpress.XtraReports.UI.PageHeaderBand
+    Friend WithEvents txtMojaFirma As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents txtTitle As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents txtSubTitle2 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents Datum As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents Broj As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents Vrsta As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents Dokument As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents Nalog As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents txtCopyRight As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrPageInfo1 As DevExpress.XtraReports.UI.XRPageInfo
+    Friend WithEvents txtUser As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel13 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel12 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel11 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel10 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblGrupa As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblKategorija As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblSifra As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents txtSubTitle3 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents Valuta As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents Kolicina As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents stanje As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents izlaz As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents ulaz As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents duguje As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents potrazuje As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents Saldo As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents vrijednost As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents ukalMarza As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents realMarza As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents ukalPorez As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents realPorez As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents fldUlaz As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents fldIzlaz As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel1 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel2 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents fldStanje As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel16 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel17 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel18 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel19 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel20 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel3 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel4 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel5 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel6 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel14 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel15 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel21 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel22 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel23 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel24 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel25 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel26 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel27 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel28 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel29 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel30 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel31 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel32 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel33 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel34 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel35 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel36 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel37 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel38 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel39 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel40 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel41 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel42 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel43 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel44 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents Ukupno As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel45 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel46 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel47 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel48 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel49 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel50 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel51 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel52 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel53 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel54 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel55 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents GFSifra As DevExpress.XtraReports.UI.GroupFooterBand
+    Friend WithEvents XrLine1 As DevExpress.XtraReports.UI.XRLine
+    Friend WithEvents fldNC As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblNC As DevExpress.XtraReports.UI.XRLabel
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+End Class

@@ -1,0 +1,4 @@
+Partial Class RMKarticeRobeSintRpt
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class

@@ -1,0 +1,143 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class RMLabeleReportA4HTML
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+    'UserControl overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim Code128Generator1 As DevExpress.XtraPrinting.BarCode.Code128Generator = New DevExpress.XtraPrinting.BarCode.Code128Generator
+        Dim EAN13Generator1 As DevExpress.XtraPrinting.BarCode.EAN13Generator = New DevExpress.XtraPrinting.BarCode.EAN13Generator
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(RMLabeleReportA4HTML))
+        Me.Detail = New DevExpress.XtraReports.UI.DetailBand
+        Me.fldCode128 = New DevExpress.XtraReports.UI.XRBarCode
+        Me.fldEAN13 = New DevExpress.XtraReports.UI.XRBarCode
+        Me.fldHTMLText = New DevExpress.XtraReports.UI.XRRichText
+        Me.TopMarginBand1 = New DevExpress.XtraReports.UI.TopMarginBand
+        Me.BottomMarginBand1 = New DevExpress.XtraReports.UI.BottomMarginBand
+        Me.RmIzvjestaji1 = New LineWin.RMIzvjestaji
+        CType(Me.fldHTMLText, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RmIzvjestaji1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+        '
+        'Detail
+        '
+        Me.Detail.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.fldCode128, Me.fldEAN13, Me.fldHTMLText})
+        Me.Detail.Dpi = 254.0!
+        Me.Detail.HeightF = 239.0!
+        Me.Detail.KeepTogether = True
+        Me.Detail.MultiColumn.ColumnCount = 3
+        Me.Detail.MultiColumn.ColumnSpacing = 6.0!
+        Me.Detail.MultiColumn.ColumnWidth = 445.0!
+        Me.Detail.MultiColumn.Layout = DevExpress.XtraPrinting.ColumnLayout.AcrossThenDown
+        Me.Detail.MultiColumn.Mode = DevExpress.XtraReports.UI.MultiColumnMode.UseColumnWidth
+        Me.Detail.Name = "Detail"
+        Me.Detail.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.Detail.SortFields.AddRange(New DevExpress.XtraReports.UI.GroupField() {New DevExpress.XtraReports.UI.GroupField("SIFRA", DevExpress.XtraReports.UI.XRColumnSortOrder.Ascending)})
+        Me.Detail.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        '
+        'fldCode128
+        '
+        Me.fldCode128.AutoModule = True
+        Me.fldCode128.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.fldCode128.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "DTZebra.SIFRA")})
+        Me.fldCode128.Dpi = 254.0!
+        Me.fldCode128.LocationFloat = New DevExpress.Utils.PointFloat(2.0!, 190.7552!)
+        Me.fldCode128.Module = 5.08!
+        Me.fldCode128.Name = "fldCode128"
+        Me.fldCode128.Padding = New DevExpress.XtraPrinting.PaddingInfo(25, 25, 0, 0, 254.0!)
+        Me.fldCode128.ShowText = False
+        Me.fldCode128.SizeF = New System.Drawing.SizeF(436.0!, 46.0!)
+        Me.fldCode128.StylePriority.UseBorders = False
+        Me.fldCode128.Symbology = Code128Generator1
+        '
+        'fldEAN13
+        '
+        Me.fldEAN13.AutoModule = True
+        Me.fldEAN13.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.fldEAN13.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "DTZebra.BARKOD")})
+        Me.fldEAN13.Dpi = 254.0!
+        Me.fldEAN13.LocationFloat = New DevExpress.Utils.PointFloat(2.0!, 2.0!)
+        Me.fldEAN13.Module = 5.08!
+        Me.fldEAN13.Name = "fldEAN13"
+        Me.fldEAN13.Padding = New DevExpress.XtraPrinting.PaddingInfo(25, 25, 0, 0, 254.0!)
+        Me.fldEAN13.ShowText = False
+        Me.fldEAN13.SizeF = New System.Drawing.SizeF(436.0!, 46.0!)
+        Me.fldEAN13.StylePriority.UseBorders = False
+        Me.fldEAN13.Symbology = EAN13Generator1
+        '
+        'fldHTMLText
+        '
+        Me.fldHTMLText.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.Dot
+        Me.fldHTMLText.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.fldHTMLText.CanGrow = False
+        Me.fldHTMLText.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Html", Nothing, "DTZebra.HTMLText")})
+        Me.fldHTMLText.Dpi = 254.0!
+        Me.fldHTMLText.Font = New System.Drawing.Font("Tahoma", 8.0!)
+        Me.fldHTMLText.LocationFloat = New DevExpress.Utils.PointFloat(2.0!, 48.24479!)
+        Me.fldHTMLText.Name = "fldHTMLText"
+        Me.fldHTMLText.SerializableRtfString = resources.GetString("fldHTMLText.SerializableRtfString")
+        Me.fldHTMLText.SizeF = New System.Drawing.SizeF(436.0!, 142.5104!)
+        Me.fldHTMLText.StylePriority.UseBorderDashStyle = False
+        Me.fldHTMLText.StylePriority.UseBorders = False
+        Me.fldHTMLText.StylePriority.UseFont = False
+        '
+        'TopMarginBand1
+        '
+        Me.TopMarginBand1.Dpi = 254.0!
+        Me.TopMarginBand1.HeightF = 0.0!
+        Me.TopMarginBand1.Name = "TopMarginBand1"
+        '
+        'BottomMarginBand1
+        '
+        Me.BottomMarginBand1.Dpi = 254.0!
+        Me.BottomMarginBand1.HeightF = 0.0!
+        Me.BottomMarginBand1.Name = "BottomMarginBand1"
+        '
+        'RmIzvjestaji1
+        '
+        Me.RmIzvjestaji1.DataSetName = "RMIzvjestaji"
+        Me.RmIzvjestaji1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'RMLabeleReportA4HTML
+        '
+        Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.Detail, Me.TopMarginBand1, Me.BottomMarginBand1})
+        Me.DataMember = "DTZebra"
+        Me.DataSource = Me.RmIzvjestaji1
+        Me.Dpi = 254.0!
+        Me.Font = New System.Drawing.Font("Tahoma", 8.0!)
+        Me.Margins = New System.Drawing.Printing.Margins(0, 0, 0, 0)
+        Me.PageHeight = 2970
+        Me.PageWidth = 2100
+        Me.PaperKind = System.Drawing.Printing.PaperKind.A4
+        Me.ReportPrintOptions.DetailCountOnEmptyDataSource = 24
+        Me.ReportUnit = DevExpress.XtraReports.UI.ReportUnit.TenthsOfAMillimeter
+        Me.ScriptLanguage = DevExpress.XtraReports.ScriptLanguage.VisualBasic
+        Me.SnapGridSize = 25.0!
+        Me.Version = "20.2"
+        CType(Me.fldHTMLText, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RmIzvjestaji1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
+
+    End Sub
+    Friend WithEvents Detail As DevExpress.XtraReports.UI.DetailBand
+    Friend WithEvents TopMarginBand1 As DevExpress.XtraReports.UI.TopMarginBand
+    Friend WithEvents BottomMarginBand1 As DevExpress.XtraReports.UI.BottomMarginBand
+    Friend WithEvents RmIzvjestaji1 As LineWin.RMIzvjestaji
+    Friend WithEvents fldHTMLText As DevExpress.XtraReports.UI.XRRichText
+    Friend WithEvents fldEAN13 As DevExpress.XtraReports.UI.XRBarCode
+    Friend WithEvents fldCode128 As DevExpress.XtraReports.UI.XRBarCode
+End Class

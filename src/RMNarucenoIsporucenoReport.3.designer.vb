@@ -1,0 +1,4 @@
+Partial Class RMNarucenoIsporucenoReport
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class

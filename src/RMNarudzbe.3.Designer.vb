@@ -1,0 +1,4 @@
+Partial Class RMNarudzbe
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class

@@ -1,0 +1,55 @@
+Partial Class RMNarudzbeKupacaForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents TLV As DevExpress.XtraTreeList.TreeList
+    Friend WithEvents tlvSKL_ID As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents tlvSKL_NAZIV As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents tlvVrstaPrava As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents tlvID As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents tlvParentID As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents cboGodina As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents SCC As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents GCZag As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GVZag As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colRMZ_ID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDOCFLAG As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents REP_ImageCombo1 As DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
+    Friend WithEvents colRMZ_SKLADISTE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_DOK As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_DATDOK As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_OBRJED As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colOBRJEDNAZIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_VD As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_KNJIZENO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_DDC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GCSta As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GVSta As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colRMS_ID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_SIFRA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_KATBR As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_NAZIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_JM As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_ULAZ As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_NC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_MPC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_ULAZNV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_ULAZMPV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_GRUPA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAGP_NAZIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_TARIFA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnPrint As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents btnServisi As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents btnIzlaz As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnNovaStavka As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnIzmjeniStavku As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnIzmjeniZaglavlje As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents pnlZag As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents btnOtkaziZag As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnSnimiZag As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents lblNapomena As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtNapomena As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents lblBroj As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblDatum As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtBroj As DevExpress.XtraEditors.TextEdit
+End Class

@@ -1,0 +1,55 @@
+Partial Class RMNarudzbeKupacaForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents deDatum As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents imlDoc As System.Windows.Forms.ImageList
+    Private WithEvents imageCollection1 As DevExpress.Utils.ImageCollection
+    Friend WithEvents colRMZ_PARTNER As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_PRIMALAC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_POS_STATUS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_POS_STOL As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_VPC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_POREZ As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_MARZA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPARTNERNAZIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_ULAZVPV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents lbnKupac As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtKupac As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblKupac As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtPrimalacOpis As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents txtPrimalac As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblPrimalac As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblNapomena2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtNapomena2 As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents colRMS_POPUSTPOS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents lblNacinPlacanja As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblDatumIsporuke As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents deDatumIsporuke As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents cboNacinPlacanja As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents cboStatus As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents lblStatus As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents PopupServisi As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents btnSnimiIzgled As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnVratiDefaultIzgled As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cm As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cm_view As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cm_new As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_newTemp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_brisi As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents pnlSta As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents ceVPC As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents btnSnimiSta As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents lblVPC As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtPopustracunica As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblIznos As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblMPC As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblPopust As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblKolicina As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceKolicina As DevExpress.XtraEditors.CalcEdit
+End Class

@@ -1,0 +1,56 @@
+Partial Class RMNarudzbeKupacaForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents txtSifra As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblSifra As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnKataloski As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnOtkaziSta As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cePopustPos As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents ceIznosBez As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents ceMPC As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents ceMPCPopust As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents chkKolicina As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ceVPCPopust As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents txtTarifa As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPorez As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPorezPos As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblTarifa As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnPopustOpis As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cePopust As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblPopustRacunica As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblPopustOpis As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtPopustOpis As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ceIznosSa As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblDodatniOpis As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtDodatniOpis As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents PopupSnimiSta As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents colP_TIPPARTNERA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnSnimiStaZatvori As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colPOS_STATUS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents lblPrebaciUnos As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnServisPredracun As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnServisFaktura As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnServisPrijenosnica As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnBrziUnos As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bckBrziUnos As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents OpenFD As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents ProgreSS As DevExpress.XtraEditors.ProgressBarControl
+    Friend WithEvents lbnNaziv As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnGrupa As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnPakovanje As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents colRMZ_DATUM_VRIJEME As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GCSkladista As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GVSkladista As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colSKLADISTE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colStanje As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colUlazi As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPREDRACUNI As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIZLAZI As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRASPOLOZIVO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents ToolTipController1 As DevExpress.Utils.ToolTipController
+    Friend WithEvents lblRaspolozivoKodDobavljaca As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ProgresStanjaCjen As DevExpress.XtraWaitForm.ProgressPanel
+    Friend WithEvents btnNovoZaglavlje As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents PopupNovoZaglavlje As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents btnNovoZagWizard As DevExpress.XtraBars.BarButtonItem
+End Class

@@ -1,0 +1,4 @@
+Partial Class RMPrijenosniceReport
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class

@@ -1,0 +1,49 @@
+Partial Class RadniNalogForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents btnPrintLabele As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cm_PregledPomocneEvidencije As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnExportJedinicneDeklaracije As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnExportKolicinskeDeklaracije As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cm_CijepanjeRN As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnCijepanjeRN As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents txtTKM As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblTKM As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents colRMZ_TKM As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents cm_TKM As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents colRMZ_DOKPRATECI As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents txtPrateciDok As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblPrateciDOk As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents colRMZ_STATUS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnProvjeraStatus As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnRasporedMaterijala As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnDodavanjeNaimenovanja As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cm_DodavanjeNaimenovanja As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents colART_ZAMJENSKI As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents lblUgovor As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LookUpUgovori As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents colART_CARINSKATARIFA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_POS_UDIOZAVODA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnServisiRNizDenvnihFaktura As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents lblKoeficijentKolicine As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceKoeficijentKolicine As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblNV As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceNV As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblPostotakUdjela As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cePostotakUdjela As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents btnPrintNormativ As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents deDatumZavrsetka As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lblDatumZavrsetka As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents colRMZ_DATDOKPRATECI As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colOznaka As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents lblOznaka As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtOznaka As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents btnPrintTrebovanje As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnKalkulacija As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnKalkulacijeL As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colRMS_UNESENIBARKOD As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnKalkulacijaMPC As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnRazduzivanjeNaimenovanja As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cm_RazduzivanjeNaimenovanja As System.Windows.Forms.ToolStripMenuItem
+End Class

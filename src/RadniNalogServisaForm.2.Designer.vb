@@ -1,0 +1,53 @@
+Partial Class RadniNalogServisaForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents SCC As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents btnNovoZaglavlje As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnIzmjeniZaglavlje As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GCSta As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GVSta As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colRMS_ID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_SIFRA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_KATBR As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_NAZIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_JM As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_GRUPA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAGP_NAZIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_IZLAZ As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_POS_PRINTORDER As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMS_POS_DOKTOR As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents pnlDole As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents btnServisi As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents btnIzlaz As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnNovaStavka As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnIzmjeniStavku As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents pnlZag As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents txtNarucilac As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lbnNarucilac As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblNarucilac As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents btnOtkaziZag As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnSnimiZag As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents pnlSta As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents lblKolicina As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtSifra As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblSifra As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnNaziv As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnOtkaziSta As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ceKolicina As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents cboGodina As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents PopupServisi As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents GCZag As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GVZag As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colRMZ_ID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDOCFLAG As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents Rep_ImageCombo As DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
+    Friend WithEvents colRMZ_SKLADISTE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_DOK As DevExpress.XtraGrid.Columns.GridColumn
+End Class

@@ -1,0 +1,56 @@
+Partial Class RealUgovoriForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents cboOpcije As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents btnIzlaz As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnPrintaj As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnBrisi As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnIzmjeni As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnNovi As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GControl As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents col_UgovorID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents col_UgovorBroj As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents col_UgovorDatum As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents lblTIP As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents xTC As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents xTPOsnovno As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents col_ZakupacOpis As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents col_PoslovniOpis As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents col_DatumZavrsetka As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents col_StatusOpis As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents txtBroj As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblBroj As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblDatum As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents deDatum As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents txtPartner As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblPartner As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnPartner As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtNapomena As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents lblDatumPrekida As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblDatumZavrsetka As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblDatumPocetka As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblDatumPredaje As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents deDatumPrekida As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents deDatumZavrsetka As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents deDatumPocetka As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents deDatumPredaje As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lblVrstaDjelatnosti As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cboVrstaDjelatnosti As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents lblVrstaFakturisanja As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cboVrstaFakturisanja As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents lblStatus As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cboStatus As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents xTPProstori As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents GCPoslovni As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GWPoslovni As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents col_ID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents col_Broj As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents col_Naziv As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents col_Povrsina As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents col_FakturnaPovrsina As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents col_VrstaIzvedbe As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents col_Cijena As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents col_CijenaRez As DevExpress.XtraGrid.Columns.GridColumn
+End Class

@@ -1,0 +1,52 @@
+Partial Class ReversiForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents TLV As DevExpress.XtraTreeList.TreeList
+    Friend WithEvents tlvSKL_ID As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents tlvSKL_NAZIV As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents tlvVrstaPrava As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents tlvID As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents tlvParentID As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents tlv_SamoOpis As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents btnIzmjeniZaglavlje As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents SCC As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents GCZag As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GVZag As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colREZ_ID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colREZ_DOK As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colREZ_DATDOK As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colREZ_VD As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colREZ_KNJIZENO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colREZ_DOKPRATECI As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colREZ_PodVD As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GCSta As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GVSta As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colRES_ID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRES_SIFRA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRES_SIFRAOPIS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_JM As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnPrint As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents btnServisi As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents btnIzlaz As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnNovaStavka As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnIzmjeniStavku As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents pnlSta As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents txtPorezPos As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtTarifa As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblPorezPos As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblTarifa As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblCijenaSa As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtSifra As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblSifra As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnOtkaziSta As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PopupPrint As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents PopupServisi As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents btnServisKopiranjeDokumenta As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnSnimiIzgledForme As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnVratiIzgled As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents txtPorez As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblPorez As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblCijenaBez As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents MyBarManager As DevExpress.XtraBars.BarManager
+End Class

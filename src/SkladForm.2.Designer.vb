@@ -1,0 +1,53 @@
+Partial Class SkladForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents lblTip As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GControl As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colSKL_ID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSKL_NAZIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSKL_Aktivno As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents cboOpcije As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents btnNovi As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnIzmjeni As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnBrisi As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnPrintaj As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnIzlaz As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents xTC As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents xTP1 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents ceAktivno As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents lblKonto As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents colSKL_WEB As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSKH_Naziv As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colG_GRADIME As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSKH_OBRJED As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSKH_Tel As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSKH_Fax As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSKH_email As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSKH_Banka As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSKH_Racun As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSKH_JIB As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colvrsta_skladista As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents PrintGControl As DevExpress.XtraPrinting.PrintingSystem
+    Friend WithEvents PrintableComponent1 As DevExpress.XtraPrinting.PrintableComponentLink
+    Friend WithEvents xTP3 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents xTP4 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents xTP5 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents lblRoba As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtKonto As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblProizvodi As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblMarza As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtMarzaP As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtMarzaR As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblRealizacija As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtRealizacijaP As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtRealizacijaR As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblNabavna As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtNabavnaP As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtNabavnaR As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblManjkovi As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtManjkoviP As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtManjkoviR As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblViskovi As DevExpress.XtraEditors.LabelControl
+End Class

@@ -1,0 +1,52 @@
+Partial Class SkladForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents txtViskoviP As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtViskoviR As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblInternaPotrosnja As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtInternaPotrosnjaP As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtInternaPotrosnjaR As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblTrosarina As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtTrosarina As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblBlagajna As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtBlagajna As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblKalo As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtKaloR As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblVlastitiTrosak As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtVlastitiTrosak As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ceWeb As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ToolTipController1 As DevExpress.Utils.ToolTipController
+    Friend WithEvents lblNaziv As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtNaziv As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblGrad As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblRTF As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblDirektor As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblWWW As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtDirektor As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtWWW As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblFax As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblTelefon As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblEmail As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtFax As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtTelefon As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtEmail As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblAdresa As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblZip As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtAdresa As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtZIP As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtRTF As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents lblHeaderPicture As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents imgHeader As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents txtBanka As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblBanka As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtFakturaFormula As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblFakturaFormula As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtSud As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblSUD As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtPIB As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblPDV As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtJIB As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblJIB As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtRacun As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblRacun As DevExpress.XtraEditors.LabelControl
+End Class

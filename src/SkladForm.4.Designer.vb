@@ -1,0 +1,52 @@
+Partial Class SkladForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents lblFooterPicture As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents imgFooter As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents btnPreuzmiZaglavlje As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ToolTipSuperControlor As DevExpress.Utils.ToolTipController
+    Friend WithEvents txtVisinaFooter As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblVisinaFooter As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtVisinaHeadera As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblVisinaHeader As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtObrJed As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblObrJed As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnObrJed As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblKorisnickaPrava As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GCprava As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GViewPrava As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colSkladiste As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colUserID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colVrstaPrava As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemCheckEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents colKorisnik As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents xTP6 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents txtFooter As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents txtHeader As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents lblIznosPologa As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceIznosPologa As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents cePologSeKoristi As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtPartnerZaBodove As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblPartnerZaBodove As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceKuponZaBodove As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ceKuponZaAkcije As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents lblHeader As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblFooter As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblIznosZaAkcije As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceIznosZaAkcije As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents txtVagaZnak As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblVagaZnak As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblPDVOpis As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblUkalkPorez As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtUkalkPorez As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblUlazniPDVUvoz As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtUlazniPDVUvoz As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblUlazniPDV As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtUlazniPDV As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblSmanjenjeVrijednosti As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtSmanjenjeVrijednosti As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblPovecanjeVrijednosti As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtPovecanjeVrijednosti As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblTrosSirovina As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtTrosSirovina As DevExpress.XtraEditors.TextEdit
+End Class

@@ -1,0 +1,62 @@
+Partial Class TouchPOSForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents pnlOsnovni As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents btnIzlaz As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnLogon As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnLogOff As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents pnlDigitron As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents pnlListaZaPrijavu As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents btnK1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents XtraScrollZaPnlIsta As DevExpress.XtraEditors.XtraScrollableControl
+    Friend WithEvents pnlRad As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents TableLayoutPnlRad As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TCKat As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents tabPageKat1 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents pnlRad21 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents pnlRad11 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents pnlRad12 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GCArtikli As DevExpress.XtraGrid.GridControl
+    Friend WithEvents CView As DevExpress.XtraGrid.Views.Card.CardView
+    Friend WithEvents ScrollzaTCGrupe As DevExpress.XtraEditors.XtraScrollableControl
+    Friend WithEvents TCGrupe As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents tabPageGrupa1 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents ImageNavigator As DevExpress.Utils.ImageCollection
+    Friend WithEvents colART_SIFRA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_NAZIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colImage As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemPicture As DevExpress.XtraEditors.Repository.RepositoryItemPictureEdit
+    Friend WithEvents colSKC_CIJENASA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnParametri As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GCRacun As DevExpress.XtraGrid.GridControl
+    Friend WithEvents lblUser As DevExpress.XtraEditors.LabelControl
+
+    Friend WithEvents AdvGrid As DevExpress.XtraGrid.Views.BandedGrid.AdvBandedGridView
+    Friend WithEvents advRMS_ID As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents advRMS_SIFRA As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents advRMZ_ID As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents advART_NAZIV As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents advRMS_IZLAZ As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents advRMS_NC As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents advRMS_MARZA As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents advRMS_VPC As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents advRMS_POREZ As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents advRMS_MPC As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents advRMS_POPUSTPOS As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents advRMS_POPUSTV As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents advRMS_POPUSTOPIS As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents advRMS_POPUSTRACUNICA As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents advRMS_IZLAZNV As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents advRMS_IZLAZMARZAV As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents advRMS_IZLAZVPV As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents advRMS_IZLAZPOREZV As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents advRMS_IZLAZMPV As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents advRMS_TARIFA As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents advRMS_POREZPOS As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents advART_POS_PLUKASE As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents advART_JM As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents advRMS_UNESENIBARKOD As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents btnStolovi As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnPrintFiskalni As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnNarudzba As DevExpress.XtraEditors.SimpleButton
+End Class

@@ -1,0 +1,4 @@
+Partial Class UgovorSpecifikacijaReport
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class

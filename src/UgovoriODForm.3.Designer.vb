@@ -1,0 +1,56 @@
+Partial Class UgovoriODForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents ceVoda As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblVoda As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cePIOPosto As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents cePIO As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblPIO As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceOsnovica As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblOsnovica As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceOlaksicaPosto As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents ceOlaksica As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblOlaksica As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceZDRPosto As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents ceZDR As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblZdr As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceOsnovicaPoreza As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblOsnovicaPoreza As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cePorezPosto As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents cePorez As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblPorez As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceNeto As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblNeto As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents colObrJed As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents cboGodinaOd As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents PopupNovi As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents btnNovi As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents btnKopiraj As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnPrintaj As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents PopupPrint As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents btnPrintAUG1031 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnPrintASD1032 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnPrintDL2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnPrintDL3 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colEntitet As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colUG_DDC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDOCFLAG As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents imlDoc As System.Windows.Forms.ImageList
+    Friend WithEvents cm As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cm_view As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cm_new As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_new_temp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cm_brisi As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Rep_ImageCombo As DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
+    Friend WithEvents GroupControlFinNalog As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents btnOtkaziFinNalog As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents pcKnjizenje As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents txtObavezaDJE As DevExpress.XtraEditors.TextEdit
+End Class

@@ -1,0 +1,53 @@
+Partial Class UgovoriTenderiForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents lblTIP As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cboGodinaOd As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents SCC As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents GCZag As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GVZag As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colUG_ID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDOCFLAG As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colUG_BROJUGOVORA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colUG_DATUMUGOVORA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colUG_ZAKUPACID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colUG_TIP As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colUG_NASLOV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colUG_TOTALVRIJEDNOST As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colUG_ANEXUGOVORA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colUG_DDC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GCSta As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GVSta As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colUGS_ID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colUGS_SIFRA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colUGS_TRAZENAKOLICINA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colART_NAZIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colUGS_UGOVORENAVPC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colUGS_UGOVORENAMPC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colUGS_POPUSTPOS_IZNOS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colUGS_TIPPOPUSTA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnNovoZaglavlje As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnIzmjeniZaglavlje As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnNovaStavka As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnIzmjeniStavku As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnIzlaz As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents Rep_ImageCombo As DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
+    Friend WithEvents btnServisi As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents PopupServisi As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents btnSnimiIzgled As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnVratiDefaultIzgled As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colUG_STATUSUGOVORAID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents imlDoc As System.Windows.Forms.ImageList
+    Friend WithEvents pnlZag As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PictureEdit2 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents btnOtkaziZag As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnSnimiZag As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents lblDatum As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents deDatum As DevExpress.XtraEditors.DateEdit
+End Class

@@ -1,0 +1,55 @@
+Partial Class UgovoriTenderiForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents txtBroj As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblBroj As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnPartner As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtPartner As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblPartner As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblNapomena As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtNapomena As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents lblNaslov As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtAnexUgovora As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblAnexUgovora As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceUkupnaVrijednost As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblUkupnaVrijednost As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents pnlSta As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents btnSnimiSta As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents lblKolicina As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtSifra As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblSifra As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnNaziv As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnOtkaziSta As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ceKolicina As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblMPC As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceMPC As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblVPC As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceVPC As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblPopustPos As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cePopustPos As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents gcVrstaPopusta As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents rgVrstaPopusta As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents PopupSnimiSta As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents btnSnimiStaZatvori As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colUG_OBJEKATID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colUG_VRSTAFAKTURISANJAID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colUG_DATUMPREDAJE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colUG_DATUMPOCETKA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colUG_ZAVRSETKA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colUG_PREKIDA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colUG_VRSTADJELATNOSTIID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colUGS_ISPORUCENO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colP_NAZIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAktivnoNaziv As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents cm As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cm_view As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cm_new As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_NewTemp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_Brisi As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lblVrijediDo As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents deDatumVrijediDo As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents colART_CARINSKATARIFA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents txtKonto As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblKonto As DevExpress.XtraEditors.LabelControl
+End Class

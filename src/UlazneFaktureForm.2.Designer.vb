@@ -1,0 +1,54 @@
+Partial Class UlazneFaktureForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents lblTip As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents GControl As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colRMZ_ID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_DOKPRATECI As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_DATDOK As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_DOK As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_PARTNER As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPARTNERNAZIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnIzlaz As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnKnjizi As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnBrisi As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnIzmjeni As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnNovi As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents xTC As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents xTP1 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents txtDobavljac As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblDobavljac As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblDatum As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtBrojRacuna As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblBrojRacuna As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cboOpcije As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents cboGodina As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents btnOtkazi As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnSnimi As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents colRMZ_OBRJED As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colOBRJEDNAZIV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_FAKIZNOS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_PDVDA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_PDVNE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRMZ_DDC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDOCFLAG As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents REP_ImageCombo As DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
+    Friend WithEvents imlDoc As System.Windows.Forms.ImageList
+    Friend WithEvents lbnDobavljac As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnObrJed As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtObrJed As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblObrJed As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceIznosSaPDV As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblPDVDa As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cePDVDa As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblPDVNe As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cePDVNe As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblIznosSaPDV As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GCStavke As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents deDatum As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents deDPO As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lblDPO As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbnSifra As DevExpress.XtraEditors.LabelControl
+End Class

@@ -1,0 +1,79 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class ValtatraExcelForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ValtatraExcelForm))
+        Me.ExcelKontrola = New DevExpress.XtraSpreadsheet.SpreadsheetControl()
+        Me.btnSnimi = New DevExpress.XtraEditors.SimpleButton()
+        Me.btnIzlaz = New DevExpress.XtraEditors.SimpleButton()
+        Me.SuspendLayout()
+        '
+        'ExcelKontrola
+        '
+        Me.ExcelKontrola.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.ExcelKontrola.Location = New System.Drawing.Point(0, 0)
+        Me.ExcelKontrola.Name = "ExcelKontrola"
+        Me.ExcelKontrola.Size = New System.Drawing.Size(970, 432)
+        Me.ExcelKontrola.TabIndex = 0
+        Me.ExcelKontrola.Text = "ExcelExport"
+        '
+        'btnSnimi
+        '
+        Me.btnSnimi.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnSnimi.Location = New System.Drawing.Point(863, 438)
+        Me.btnSnimi.Name = "btnSnimi"
+        Me.btnSnimi.Size = New System.Drawing.Size(95, 32)
+        Me.btnSnimi.TabIndex = 1
+        Me.btnSnimi.Text = "&Snimi"
+        '
+        'btnIzlaz
+        '
+        Me.btnIzlaz.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.btnIzlaz.Location = New System.Drawing.Point(12, 438)
+        Me.btnIzlaz.Name = "btnIzlaz"
+        Me.btnIzlaz.Size = New System.Drawing.Size(95, 32)
+        Me.btnIzlaz.TabIndex = 2
+        Me.btnIzlaz.Text = "I&zlaz"
+        '
+        'ValtatraExcelForm
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(970, 478)
+        Me.Controls.Add(Me.btnIzlaz)
+        Me.Controls.Add(Me.btnSnimi)
+        Me.Controls.Add(Me.ExcelKontrola)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "ValtatraExcelForm"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Excel"
+        Me.ResumeLayout(False)
+
+    End Sub
+
+    Friend WithEvents ExcelKontrola As DevExpress.XtraSpreadsheet.SpreadsheetControl
+    Friend WithEvents btnSnimi As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnIzlaz As DevExpress.XtraEditors.SimpleButton
+End Class

@@ -1,0 +1,54 @@
+Partial Class ValtatraObracunForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents btnPreuzmiRadnike As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnPrenesiRadnike As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnKreirajObracun As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnSemaKontiranja As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnPripremaZaNavision As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnExportUExcel As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnPregledNaloga As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnIzlaz As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents tekst As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents btnNotepad As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GCSchemaKnjizenja As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents btnSnimiSchema As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnOtkaziSchema As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cbRegresO As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents regresO As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cbRegresT As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LabelControl18 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents regresT As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cbPrevozO As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents prevozO As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cbPrevozT As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LabelControl17 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents prevozT As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cbTopliO As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents topliO As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cbTopliT As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LabelControl16 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents topliT As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cbNepogodeO As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents nepogodeO As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cbNepogodeT As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LabelControl15 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents NepogodeT As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cbVodaO As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents vodaO As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cbVodaT As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LabelControl14 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents vodaT As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cbNEZ As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LabelControl13 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents NEZ As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cbZDR As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ZDR As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cbPIO As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LabelControl11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PIO As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cbDopIzPlata As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents izPlaca As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl10 As DevExpress.XtraEditors.LabelControl
+End Class

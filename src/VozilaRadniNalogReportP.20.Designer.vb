@@ -1,0 +1,4 @@
+Partial Class VozilaRadniNalogReportP
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class

@@ -1,0 +1,6 @@
+Imports DevExpress.XtraReports.UI
+
+Partial Public Class VozilaRadniNalogReportP
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class
