@@ -1,0 +1,11 @@
+' Stand-in for the DevExpress namespace DevExpress.Data.PivotGrid: only the types and members that LineWin uses, on Windows Forms.
+Namespace DevExpress.Data.PivotGrid
+
+    Public Enum PivotSummaryType
+        [Custom]
+        [Sum]
+        [Max]
+        [Count]
+    End Enum
+
+End Namespace
