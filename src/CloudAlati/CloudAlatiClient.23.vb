@@ -12,7 +12,7 @@ Namespace CloudAlati
         ''' index, so both must change together. The delegates are created on the first call and
         ''' reused by every later call on this client instance.
         ''' </summary>
-        Public Sub Fiskalizacija_SnimiAsync(ByVal FirmaID As String, ByVal ID As Integer, ByVal Partner As String, ByVal IBFU As String, ByVal Mjesto As String, ByVal Ugovor As String, ByVal DatumFis As Date, ByVal DatumDef As Date, ByVal Status As String, ByVal Napomena As String, ByVal RBRP As String, ByVal ServisNapomena As String, ByVal ServisDatum As Date, ByVal Prioritet As String, ByVal sMessage As String, ByVal userState As Object)
+        Public Overloads Sub Fiskalizacija_SnimiAsync(ByVal FirmaID As String, ByVal ID As Integer, ByVal Partner As String, ByVal IBFU As String, ByVal Mjesto As String, ByVal Ugovor As String, ByVal DatumFis As Date, ByVal DatumDef As Date, ByVal Status As String, ByVal Napomena As String, ByVal RBRP As String, ByVal ServisNapomena As String, ByVal ServisDatum As Date, ByVal Prioritet As String, ByVal sMessage As String, ByVal userState As Object)
             If (Me.onBeginFiskalizacija_SnimiDelegate Is Nothing) Then
                 Me.onBeginFiskalizacija_SnimiDelegate = AddressOf Me.OnBeginFiskalizacija_Snimi
             End If
@@ -446,7 +446,7 @@ Namespace CloudAlati
         ''' This overload passes Nothing as userState. Its completion carries no marker to tell it
         ''' apart from other outstanding imports on the same client.
         ''' </summary>
-        Public Sub SS_INV_XLSImportAsync(ByVal Firma As String, ByVal ZagID As Integer, ByVal DS As System.Data.DataSet, ByVal SaBrisanjem As Boolean)
+        Public Overloads Sub SS_INV_XLSImportAsync(ByVal Firma As String, ByVal ZagID As Integer, ByVal DS As System.Data.DataSet, ByVal SaBrisanjem As Boolean)
             Me.SS_INV_XLSImportAsync(Firma, ZagID, DS, SaBrisanjem, Nothing)
         End Sub
         

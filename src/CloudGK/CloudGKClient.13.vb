@@ -4,7 +4,7 @@ Namespace CloudGK
         Inherits System.ServiceModel.ClientBase(Of LineWin.CloudGK.ICloudGK)
         Implements LineWin.CloudGK.ICloudGK
 
-        Public Sub UF_BrisiAsync(ByVal FirmaID As String, ByVal ZagID As Integer, ByVal userState As Object)
+        Public Overloads Sub UF_BrisiAsync(ByVal FirmaID As String, ByVal ZagID As Integer, ByVal userState As Object)
             ' Each delegate is made on first use and kept in a field, so repeated async calls
             ' reuse it instead of creating a new one every time.
             If (Me.onBeginUF_BrisiDelegate Is Nothing) Then
@@ -486,7 +486,7 @@ Namespace CloudGK
             End If
         End Sub
 
-        Public Sub GK_SS_PocStanje_ByteAsync(ByVal Firma As String, ByVal xGodina As String, ByVal iVrsta As Short, ByVal sMessage As String)
+        Public Overloads Sub GK_SS_PocStanje_ByteAsync(ByVal Firma As String, ByVal xGodina As String, ByVal iVrsta As Short, ByVal sMessage As String)
             Me.GK_SS_PocStanje_ByteAsync(Firma, xGodina, iVrsta, sMessage, Nothing)
         End Sub
 

@@ -10,7 +10,7 @@ Namespace CloudGK
         Inherits System.ServiceModel.ClientBase(Of LineWin.CloudGK.ICloudGK)
         Implements LineWin.CloudGK.ICloudGK
         
-        Public Sub DospPotDokAsync(ByVal FirmaID As String, ByVal Partner As String, ByVal NaDan As Date, ByVal sMesage As String, ByVal userState As Object)
+        Public Overloads Sub DospPotDokAsync(ByVal FirmaID As String, ByVal Partner As String, ByVal NaDan As Date, ByVal sMesage As String, ByVal userState As Object)
             ' The three delegates are created on first use and kept on this client instance, so
             ' later calls reuse them instead of allocating new ones.
             If (Me.onBeginDospPotDokDelegate Is Nothing) Then

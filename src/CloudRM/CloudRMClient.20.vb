@@ -3,7 +3,7 @@ Partial Public Class CloudRMClient
     Inherits System.ServiceModel.ClientBase(Of LineWin.CloudRM.ICloudRM)
     Implements LineWin.CloudRM.ICloudRM
     
-    Public Sub DaLiFakturaSaOvimBrojemVecPostojiAsync(ByVal FirmaID As String, ByVal Skladiste As Short, ByVal idZagalavljaZbogModify As Integer, ByVal BrojDokumenta As String, ByVal Godina As Short, ByVal VD As Short, ByVal userState As Object)
+    Public Overloads Sub DaLiFakturaSaOvimBrojemVecPostojiAsync(ByVal FirmaID As String, ByVal Skladiste As Short, ByVal idZagalavljaZbogModify As Integer, ByVal BrojDokumenta As String, ByVal Godina As Short, ByVal VD As Short, ByVal userState As Object)
         ' The three delegates are created on the first call and cached on this instance, and later
         ' calls reuse them.
         If (Me.onBeginDaLiFakturaSaOvimBrojemVecPostojiDelegate Is Nothing) Then

@@ -4,8 +4,6 @@ Option Explicit On
 
 Namespace CloudRM
     
-    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0")>  _
     Partial Public Class CloudRMClient
         Inherits System.ServiceModel.ClientBase(Of LineWin.CloudRM.ICloudRM)
         Implements LineWin.CloudRM.ICloudRM

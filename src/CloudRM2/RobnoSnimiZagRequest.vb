@@ -50,7 +50,7 @@ Public Class RobnoSnimiZagRequest
             Me.sVaucer = sVaucer
         End Sub
     End Class
-    <Diagnostics.DebuggerStepThroughAttribute(), _
+    <System.Diagnostics.DebuggerStepThroughAttribute(), _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"), _
  System.ServiceModel.MessageContractAttribute(WrapperName:="RobnoSnimiResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=True)> _
     Public Class RobnoSnimiResponse
@@ -82,7 +82,7 @@ Public Class RobnoSnimiZagRequest
     ''' Request carrying a spreadsheet of pro-forma items for one document. The wrapper name is the
     ''' operation element name and carries no Request suffix.
     ''' </summary>
-    <Diagnostics.DebuggerStepThroughAttribute(), _
+    <System.Diagnostics.DebuggerStepThroughAttribute(), _
 System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"), _
 System.ServiceModel.MessageContractAttribute(WrapperName:="EMI_Predracuni_Stavke_Excel", WrapperNamespace:="http://tempuri.org/", IsWrapped:=True)> _
     Public Class EMI_Predracuni_Stavke_ExcelRequest
@@ -121,7 +121,7 @@ System.ServiceModel.MessageContractAttribute(WrapperName:="EMI_Predracuni_Stavke
             Me.StaData = StaData
         End Sub
     End Class
-    <Diagnostics.DebuggerStepThroughAttribute(), _
+    <System.Diagnostics.DebuggerStepThroughAttribute(), _
     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"), _
     System.ServiceModel.MessageContractAttribute(WrapperName:="EMI_Predracuni_Stavke_ExcelResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=True)> _
     Public Class EMI_Predracuni_Stavke_ExcelResponse
@@ -141,7 +141,7 @@ System.ServiceModel.MessageContractAttribute(WrapperName:="EMI_Predracuni_Stavke
             Me.EMI_Predracuni_Stavke_ExcelResult = EMI_Predracuni_Stavke_ExcelResult
         End Sub
     End Class
-    <Diagnostics.DebuggerStepThroughAttribute(), _
+    <System.Diagnostics.DebuggerStepThroughAttribute(), _
 System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"), _
 System.ServiceModel.MessageContractAttribute(WrapperName:="SaveKorpuQuantum", WrapperNamespace:="http://tempuri.org/", IsWrapped:=True)> _
     Public Class SaveKorpuQuantumRequest
@@ -174,7 +174,7 @@ System.ServiceModel.MessageContractAttribute(WrapperName:="SaveKorpuQuantum", Wr
             Me.sErr = sErr
         End Sub
     End Class
-    <Diagnostics.DebuggerStepThroughAttribute(), _
+    <System.Diagnostics.DebuggerStepThroughAttribute(), _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"), _
  System.ServiceModel.MessageContractAttribute(WrapperName:="SaveKorpuQuantumResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=True)> _
     Public Class SaveKorpuQuantumResponse
@@ -195,7 +195,7 @@ System.ServiceModel.MessageContractAttribute(WrapperName:="SaveKorpuQuantum", Wr
             Me.sErr = sErr
         End Sub
     End Class
-    <Diagnostics.DebuggerStepThroughAttribute(), _
+    <System.Diagnostics.DebuggerStepThroughAttribute(), _
     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"), _
     System.ServiceModel.MessageContractAttribute(WrapperName:="PripremiUpdatePricesQuantum", WrapperNamespace:="http://tempuri.org/", IsWrapped:=True)> _
     Public Class PripremiUpdatePricesQuantumRequest

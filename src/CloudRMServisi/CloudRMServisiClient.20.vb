@@ -11,7 +11,7 @@ Namespace CloudRMServisi
         ''' This uses the same lazily cached delegates as the other Async methods. userState is
         ''' passed through unchanged to e.UserState of the completed event.
         ''' </summary>
-        Public Sub Prijenosnice_PravljenjeOdInventureAsync(ByVal FirmaID As String, ByVal ZagID1 As Integer, ByVal ZagID2 As Integer, ByVal SkladID1 As Short, ByVal SkladID2 As Short, ByVal VS1 As Short, ByVal VS2 As Short, ByVal Datum As Date, ByVal xGNC As Short, ByVal xGK As Short, ByVal xGz As Short, ByVal NacinCijena As Short, ByVal Jezik As String, ByVal DTPolazno As System.Data.DataTable, ByVal NastaloOdZag As Integer, ByVal userState As Object)
+        Public Overloads Sub Prijenosnice_PravljenjeOdInventureAsync(ByVal FirmaID As String, ByVal ZagID1 As Integer, ByVal ZagID2 As Integer, ByVal SkladID1 As Short, ByVal SkladID2 As Short, ByVal VS1 As Short, ByVal VS2 As Short, ByVal Datum As Date, ByVal xGNC As Short, ByVal xGK As Short, ByVal xGz As Short, ByVal NacinCijena As Short, ByVal Jezik As String, ByVal DTPolazno As System.Data.DataTable, ByVal NastaloOdZag As Integer, ByVal userState As Object)
             If (Me.onBeginPrijenosnice_PravljenjeOdInventureDelegate Is Nothing) Then
                 Me.onBeginPrijenosnice_PravljenjeOdInventureDelegate = AddressOf Me.OnBeginPrijenosnice_PravljenjeOdInventure
             End If

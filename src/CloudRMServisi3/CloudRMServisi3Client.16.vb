@@ -3,8 +3,6 @@ Imports System.ServiceModel
 
 Namespace CloudRMServisi3
     
-    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0")>  _
     Partial Public Class CloudRMServisi3Client
         Inherits System.ServiceModel.ClientBase(Of LineWin.CloudRMServisi3.ICloudRMServisi3)
         Implements LineWin.CloudRMServisi3.ICloudRMServisi3

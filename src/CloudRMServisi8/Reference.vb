@@ -116,8 +116,8 @@ Namespace CloudRMServisi8
         ''' flattened overload below is the one normally called.
         ''' </summary>
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function FactProdaja_UF_Adacta(ByVal request As LineWin.CloudRMServisi8.FactReq) As LineWin.CloudRMServisi8.FactResp Implements LineWin.CloudRMServisi8.ICloudRMServisi8.FactProdaja_UF_Adacta
-            Return MyBase.Channel.FactProdaja_UF_Adacta(request)
+        Public Function FactProdaja_UF_Welvilio(ByVal request As LineWin.CloudRMServisi8.FactReq) As LineWin.CloudRMServisi8.FactResp Implements LineWin.CloudRMServisi8.ICloudRMServisi8.FactProdaja_UF_Welvilio
+            Return MyBase.Channel.FactProdaja_UF_Welvilio(request)
         End Function
         
         ''' <summary>
@@ -125,70 +125,70 @@ Namespace CloudRMServisi8
         ''' bytes are returned as received: nothing here acts on IsZip, so any decompression is left
         ''' to the caller, who must read IsZip before using the bytes.
         ''' </summary>
-        Public Function FactProdaja_UF_Adacta(ByVal FirmaID As String, ByVal NaDan As Date, ByVal Prodaja_Povrat As Short, <System.Runtime.InteropServices.OutAttribute()> ByRef IsZip As Boolean, <System.Runtime.InteropServices.OutAttribute()> ByRef Odgovor As String) As Byte()
+        Public Function FactProdaja_UF_Welvilio(ByVal FirmaID As String, ByVal NaDan As Date, ByVal Prodaja_Povrat As Short, <System.Runtime.InteropServices.OutAttribute()> ByRef IsZip As Boolean, <System.Runtime.InteropServices.OutAttribute()> ByRef Odgovor As String) As Byte()
             Dim inValue As LineWin.CloudRMServisi8.FactReq = New LineWin.CloudRMServisi8.FactReq()
             inValue.FirmaID = FirmaID
             inValue.NaDan = NaDan
             inValue.Prodaja_Povrat = Prodaja_Povrat
             ' The call goes through the interface cast so that it reaches the member implementing
             ' the contract operation. That is the message-contract overload above, not this one.
-            Dim retVal As LineWin.CloudRMServisi8.FactResp = CType(Me,LineWin.CloudRMServisi8.ICloudRMServisi8).FactProdaja_UF_Adacta(inValue)
+            Dim retVal As LineWin.CloudRMServisi8.FactResp = CType(Me,LineWin.CloudRMServisi8.ICloudRMServisi8).FactProdaja_UF_Welvilio(inValue)
             IsZip = retVal.IsZip
             Odgovor = retVal.Odgovor
             Return retVal.Bajtovi
         End Function
         
-        Public Function KontrolaRekorda_UF_Adacta(ByVal FirmaID As String, ByVal brojDana As Integer) As System.Data.DataSet Implements LineWin.CloudRMServisi8.ICloudRMServisi8.KontrolaRekorda_UF_Adacta
-            Return MyBase.Channel.KontrolaRekorda_UF_Adacta(FirmaID, brojDana)
+        Public Function KontrolaRekorda_UF_Welvilio(ByVal FirmaID As String, ByVal brojDana As Integer) As System.Data.DataSet Implements LineWin.CloudRMServisi8.ICloudRMServisi8.KontrolaRekorda_UF_Welvilio
+            Return MyBase.Channel.KontrolaRekorda_UF_Welvilio(FirmaID, brojDana)
         End Function
         
-        Public Function StanjaPoRokovima_UF_Adacta(ByVal FirmaID As String) As System.Data.DataSet Implements LineWin.CloudRMServisi8.ICloudRMServisi8.StanjaPoRokovima_UF_Adacta
-            Return MyBase.Channel.StanjaPoRokovima_UF_Adacta(FirmaID)
+        Public Function StanjaPoRokovima_UF_Welvilio(ByVal FirmaID As String) As System.Data.DataSet Implements LineWin.CloudRMServisi8.ICloudRMServisi8.StanjaPoRokovima_UF_Welvilio
+            Return MyBase.Channel.StanjaPoRokovima_UF_Welvilio(FirmaID)
         End Function
         
         ''' <summary>
         ''' The class-level name differs from the operation it implements, so the overload taking
         ''' only FirmaID can use the plain name. Code calling through the interface still uses
-        ''' DimArtikli_UF_Adacta.
+        ''' DimArtikli_UF_Welvilio.
         ''' </summary>
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function CloudRMServisi8_ICloudRMServisi8_DimArtikli_UF_Adacta(ByVal request As LineWin.CloudRMServisi8.DimArtikli_UF_AdactaRequest) As LineWin.CloudRMServisi8.DimArtikli_UF_AdactaResponse Implements LineWin.CloudRMServisi8.ICloudRMServisi8.DimArtikli_UF_Adacta
-            Return MyBase.Channel.DimArtikli_UF_Adacta(request)
+        Public Function CloudRMServisi8_ICloudRMServisi8_DimArtikli_UF_Welvilio(ByVal request As LineWin.CloudRMServisi8.DimArtikli_UF_WelvilioRequest) As LineWin.CloudRMServisi8.DimArtikli_UF_WelvilioResponse Implements LineWin.CloudRMServisi8.ICloudRMServisi8.DimArtikli_UF_Welvilio
+            Return MyBase.Channel.DimArtikli_UF_Welvilio(request)
         End Function
         
-        Public Function DimArtikli_UF_Adacta(ByVal FirmaID As String) As Byte()
-            Dim inValue As LineWin.CloudRMServisi8.DimArtikli_UF_AdactaRequest = New LineWin.CloudRMServisi8.DimArtikli_UF_AdactaRequest()
+        Public Function DimArtikli_UF_Welvilio(ByVal FirmaID As String) As Byte()
+            Dim inValue As LineWin.CloudRMServisi8.DimArtikli_UF_WelvilioRequest = New LineWin.CloudRMServisi8.DimArtikli_UF_WelvilioRequest()
             inValue.FirmaID = FirmaID
             ' Casting to the interface dispatches to the member whose Implements clause names
-            ' DimArtikli_UF_Adacta, whatever that member is called. So this reaches the
+            ' DimArtikli_UF_Welvilio, whatever that member is called. So this reaches the
             ' differently named method above, not this overload.
-            Dim retVal As LineWin.CloudRMServisi8.DimArtikli_UF_AdactaResponse = CType(Me,LineWin.CloudRMServisi8.ICloudRMServisi8).DimArtikli_UF_Adacta(inValue)
+            Dim retVal As LineWin.CloudRMServisi8.DimArtikli_UF_WelvilioResponse = CType(Me,LineWin.CloudRMServisi8.ICloudRMServisi8).DimArtikli_UF_Welvilio(inValue)
             ' Only the result bytes are handed back; the response wrapper itself is discarded.
-            Return retVal.DimArtikli_UF_AdactaResult
+            Return retVal.DimArtikli_UF_WelvilioResult
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function FactGK_UF_Adacta(ByVal request As LineWin.CloudRMServisi8.FactReq) As LineWin.CloudRMServisi8.FactResp Implements LineWin.CloudRMServisi8.ICloudRMServisi8.FactGK_UF_Adacta
-            Return MyBase.Channel.FactGK_UF_Adacta(request)
+        Public Function FactGK_UF_Welvilio(ByVal request As LineWin.CloudRMServisi8.FactReq) As LineWin.CloudRMServisi8.FactResp Implements LineWin.CloudRMServisi8.ICloudRMServisi8.FactGK_UF_Welvilio
+            Return MyBase.Channel.FactGK_UF_Welvilio(request)
         End Function
         
         ''' <summary>
-        ''' This works the same way as the FactProdaja_UF_Adacta overload. The returned bytes are
+        ''' This works the same way as the FactProdaja_UF_Welvilio overload. The returned bytes are
         ''' passed back unchanged, and IsZip and Odgovor are copied out of the response.
         ''' </summary>
-        Public Function FactGK_UF_Adacta(ByVal FirmaID As String, ByVal NaDan As Date, ByVal Prodaja_Povrat As Short, <System.Runtime.InteropServices.OutAttribute()> ByRef IsZip As Boolean, <System.Runtime.InteropServices.OutAttribute()> ByRef Odgovor As String) As Byte()
+        Public Function FactGK_UF_Welvilio(ByVal FirmaID As String, ByVal NaDan As Date, ByVal Prodaja_Povrat As Short, <System.Runtime.InteropServices.OutAttribute()> ByRef IsZip As Boolean, <System.Runtime.InteropServices.OutAttribute()> ByRef Odgovor As String) As Byte()
             Dim inValue As LineWin.CloudRMServisi8.FactReq = New LineWin.CloudRMServisi8.FactReq()
             inValue.FirmaID = FirmaID
             inValue.NaDan = NaDan
             inValue.Prodaja_Povrat = Prodaja_Povrat
-            Dim retVal As LineWin.CloudRMServisi8.FactResp = CType(Me,LineWin.CloudRMServisi8.ICloudRMServisi8).FactGK_UF_Adacta(inValue)
+            Dim retVal As LineWin.CloudRMServisi8.FactResp = CType(Me,LineWin.CloudRMServisi8.ICloudRMServisi8).FactGK_UF_Welvilio(inValue)
             IsZip = retVal.IsZip
             Odgovor = retVal.Odgovor
             Return retVal.Bajtovi
         End Function
         
-        Public Function KontrolaRekordaGK_UF_Adacta(ByVal FirmaID As String, ByVal brojDana As Integer) As System.Data.DataSet Implements LineWin.CloudRMServisi8.ICloudRMServisi8.KontrolaRekordaGK_UF_Adacta
-            Return MyBase.Channel.KontrolaRekordaGK_UF_Adacta(FirmaID, brojDana)
+        Public Function KontrolaRekordaGK_UF_Welvilio(ByVal FirmaID As String, ByVal brojDana As Integer) As System.Data.DataSet Implements LineWin.CloudRMServisi8.ICloudRMServisi8.KontrolaRekordaGK_UF_Welvilio
+            Return MyBase.Channel.KontrolaRekordaGK_UF_Welvilio(FirmaID, brojDana)
         End Function
         
         Public Function Products_FZO(ByVal FirmaID As String) As System.Data.DataSet Implements LineWin.CloudRMServisi8.ICloudRMServisi8.Products_FZO

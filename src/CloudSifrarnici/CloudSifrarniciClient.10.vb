@@ -614,7 +614,7 @@ Namespace CloudSifrarnici
         ''' Background delete of a small item with a Nothing userState. The outcome arrives only
         ''' through Brisi_SitniCompleted.
         ''' </summary>
-        Public Sub Brisi_SitniAsync(ByVal Firma As String, ByVal Sifra As String)
+        Public Overloads Sub Brisi_SitniAsync(ByVal Firma As String, ByVal Sifra As String)
             Me.Brisi_SitniAsync(Firma, Sifra, Nothing)
         End Sub
         

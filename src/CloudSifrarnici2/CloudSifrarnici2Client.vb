@@ -67,8 +67,8 @@ Namespace CloudSifrarnici2
             Return MyBase.Channel.Politike_Print(FirmaID, OdDat, DoDat, Naziv, sMessage)
         End Function
 
-        Public Function Politike_ELIjovski(ByVal FirmaID As String, ByVal xPartnerID As String, ByVal xSifra As String, ByVal xDatum As Date, ByVal XTipPartnera As String, ByVal xProizvodjac As String, ByVal xMarka As String, ByVal xGrupa As String, ByVal xRang As String, ByVal xKupacDobavljac As Integer, ByVal xVS As Integer, ByVal xSklad As Integer, ByVal xNC As Decimal, ByVal xVPC As Decimal, ByVal bForceMarza As Boolean) As System.Data.DataSet Implements LineWin.CloudSifrarnici2.ICloudSifrarnici2.Politike_ELIjovski
-            Return MyBase.Channel.Politike_ELIjovski(FirmaID, xPartnerID, xSifra, xDatum, XTipPartnera, xProizvodjac, xMarka, xGrupa, xRang, xKupacDobavljac, xVS, xSklad, xNC, xVPC, bForceMarza)
+        Public Function Politike_SydaVel(ByVal FirmaID As String, ByVal xPartnerID As String, ByVal xSifra As String, ByVal xDatum As Date, ByVal XTipPartnera As String, ByVal xProizvodjac As String, ByVal xMarka As String, ByVal xGrupa As String, ByVal xRang As String, ByVal xKupacDobavljac As Integer, ByVal xVS As Integer, ByVal xSklad As Integer, ByVal xNC As Decimal, ByVal xVPC As Decimal, ByVal bForceMarza As Boolean) As System.Data.DataSet Implements LineWin.CloudSifrarnici2.ICloudSifrarnici2.Politike_SydaVel
+            Return MyBase.Channel.Politike_SydaVel(FirmaID, xPartnerID, xSifra, xDatum, XTipPartnera, xProizvodjac, xMarka, xGrupa, xRang, xKupacDobavljac, xVS, xSklad, xNC, xVPC, bForceMarza)
         End Function
 
         ''' <summary>

@@ -12,7 +12,7 @@ Namespace SolreRel
         ''' The result reaches the caller only through the KnjiziPlatuCompleted event. The sMessage
         ''' argument here is input only.
         ''' </summary>
-        Public Sub KnjiziPlatuAsync(ByVal FirmaID As String, ByVal ZagID As String, ByVal DatNalog As Date, ByVal PoPartneru As Short, ByVal sMessage As String, ByVal userState As Object)
+        Public Overloads Sub KnjiziPlatuAsync(ByVal FirmaID As String, ByVal ZagID As String, ByVal DatNalog As Date, ByVal PoPartneru As Short, ByVal sMessage As String, ByVal userState As Object)
             If (Me.onBeginKnjiziPlatuDelegate Is Nothing) Then
                 ' The three delegates are created on the first call and reused by later calls on
                 ' the same client.

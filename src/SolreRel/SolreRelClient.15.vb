@@ -83,12 +83,12 @@ Namespace SolreRel
         ''' method and Completed event are listed first.
         ''' </summary>
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function BeginUgovoriOD_Kopiraj(ByVal FirmaID As String, ByVal xNizID As String, ByRef sMessage As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Public Function BeginUgovoriOD_Kopiraj(ByVal FirmaID As String, ByVal xNizID As String, ByRef sMessage As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements LineWin.SolreRel.ISolreRel.BeginUgovoriOD_Kopiraj
             Return MyBase.Channel.BeginUgovoriOD_Kopiraj(FirmaID, xNizID, sMessage, callback, asyncState)
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndUgovoriOD_Kopiraj(ByRef sMessage As String, ByVal result As System.IAsyncResult) As Boolean
+        Public Function EndUgovoriOD_Kopiraj(ByRef sMessage As String, ByVal result As System.IAsyncResult) As Boolean Implements LineWin.SolreRel.ISolreRel.EndUgovoriOD_Kopiraj
             Return MyBase.Channel.EndUgovoriOD_Kopiraj(sMessage, result)
         End Function
         
@@ -154,12 +154,12 @@ Namespace SolreRel
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function BeginUgovoriOD_Brisi(ByVal FirmaID As String, ByVal xNizID As String, ByRef sMessage As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Public Function BeginUgovoriOD_Brisi(ByVal FirmaID As String, ByVal xNizID As String, ByRef sMessage As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements LineWin.SolreRel.ISolreRel.BeginUgovoriOD_Brisi
             Return MyBase.Channel.BeginUgovoriOD_Brisi(FirmaID, xNizID, sMessage, callback, asyncState)
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndUgovoriOD_Brisi(ByRef sMessage As String, ByVal result As System.IAsyncResult) As Boolean
+        Public Function EndUgovoriOD_Brisi(ByRef sMessage As String, ByVal result As System.IAsyncResult) As Boolean Implements LineWin.SolreRel.ISolreRel.EndUgovoriOD_Brisi
             Return MyBase.Channel.EndUgovoriOD_Brisi(sMessage, result)
         End Function
         
@@ -215,12 +215,12 @@ Namespace SolreRel
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function BeginUgovoriOD_PrintObrazaca(ByVal FirmaID As String, ByVal Tip As Byte, ByVal sNiz As String, ByRef sMessage As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Public Function BeginUgovoriOD_PrintObrazaca(ByVal FirmaID As String, ByVal Tip As Byte, ByVal sNiz As String, ByRef sMessage As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements LineWin.SolreRel.ISolreRel.BeginUgovoriOD_PrintObrazaca
             Return MyBase.Channel.BeginUgovoriOD_PrintObrazaca(FirmaID, Tip, sNiz, sMessage, callback, asyncState)
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndUgovoriOD_PrintObrazaca(ByRef sMessage As String, ByVal result As System.IAsyncResult) As System.Data.DataSet
+        Public Function EndUgovoriOD_PrintObrazaca(ByRef sMessage As String, ByVal result As System.IAsyncResult) As System.Data.DataSet Implements LineWin.SolreRel.ISolreRel.EndUgovoriOD_PrintObrazaca
             Return MyBase.Channel.EndUgovoriOD_PrintObrazaca(sMessage, result)
         End Function
         
@@ -287,12 +287,12 @@ Namespace SolreRel
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function BeginUgovoriOD_Specifikacija(ByVal FirmaID As String, ByVal xNiz As String, ByRef sMessage As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Public Function BeginUgovoriOD_Specifikacija(ByVal FirmaID As String, ByVal xNiz As String, ByRef sMessage As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements LineWin.SolreRel.ISolreRel.BeginUgovoriOD_Specifikacija
             Return MyBase.Channel.BeginUgovoriOD_Specifikacija(FirmaID, xNiz, sMessage, callback, asyncState)
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndUgovoriOD_Specifikacija(ByRef sMessage As String, ByVal result As System.IAsyncResult) As System.Data.DataSet
+        Public Function EndUgovoriOD_Specifikacija(ByRef sMessage As String, ByVal result As System.IAsyncResult) As System.Data.DataSet Implements LineWin.SolreRel.ISolreRel.EndUgovoriOD_Specifikacija
             Return MyBase.Channel.EndUgovoriOD_Specifikacija(sMessage, result)
         End Function
         
@@ -345,12 +345,12 @@ Namespace SolreRel
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function BeginUgovoriOD_SpecifikacijaRS_DL2_Izvjestaj(ByVal FirmaID As String, ByVal xNiz As String, ByRef sMessage As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Public Function BeginUgovoriOD_SpecifikacijaRS_DL2_Izvjestaj(ByVal FirmaID As String, ByVal xNiz As String, ByRef sMessage As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements LineWin.SolreRel.ISolreRel.BeginUgovoriOD_SpecifikacijaRS_DL2_Izvjestaj
             Return MyBase.Channel.BeginUgovoriOD_SpecifikacijaRS_DL2_Izvjestaj(FirmaID, xNiz, sMessage, callback, asyncState)
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndUgovoriOD_SpecifikacijaRS_DL2_Izvjestaj(ByRef sMessage As String, ByVal result As System.IAsyncResult) As System.Data.DataSet
+        Public Function EndUgovoriOD_SpecifikacijaRS_DL2_Izvjestaj(ByRef sMessage As String, ByVal result As System.IAsyncResult) As System.Data.DataSet Implements LineWin.SolreRel.ISolreRel.EndUgovoriOD_SpecifikacijaRS_DL2_Izvjestaj
             Return MyBase.Channel.EndUgovoriOD_SpecifikacijaRS_DL2_Izvjestaj(sMessage, result)
         End Function
         
@@ -400,12 +400,12 @@ Namespace SolreRel
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function BeginUgovoriOD_SpecifikacijaRS_DL3_Izvjestaj(ByVal FirmaID As String, ByVal xNiz As String, ByRef sMessage As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Public Function BeginUgovoriOD_SpecifikacijaRS_DL3_Izvjestaj(ByVal FirmaID As String, ByVal xNiz As String, ByRef sMessage As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements LineWin.SolreRel.ISolreRel.BeginUgovoriOD_SpecifikacijaRS_DL3_Izvjestaj
             Return MyBase.Channel.BeginUgovoriOD_SpecifikacijaRS_DL3_Izvjestaj(FirmaID, xNiz, sMessage, callback, asyncState)
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndUgovoriOD_SpecifikacijaRS_DL3_Izvjestaj(ByRef sMessage As String, ByVal result As System.IAsyncResult) As System.Data.DataSet
+        Public Function EndUgovoriOD_SpecifikacijaRS_DL3_Izvjestaj(ByRef sMessage As String, ByVal result As System.IAsyncResult) As System.Data.DataSet Implements LineWin.SolreRel.ISolreRel.EndUgovoriOD_SpecifikacijaRS_DL3_Izvjestaj
             Return MyBase.Channel.EndUgovoriOD_SpecifikacijaRS_DL3_Izvjestaj(sMessage, result)
         End Function
         
@@ -459,12 +459,12 @@ Namespace SolreRel
         ''' EndUgovoriOD_GodisnjiFBH, not through this ByRef argument.
         ''' </summary>
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function BeginUgovoriOD_GodisnjiFBH(ByVal FirmaID As String, ByVal GodinaMjesecOd As Integer, ByVal GodinaMjesecDo As Integer, ByVal JedanRadnik As String, ByVal AUG As Boolean, ByRef sMessage As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Public Function BeginUgovoriOD_GodisnjiFBH(ByVal FirmaID As String, ByVal GodinaMjesecOd As Integer, ByVal GodinaMjesecDo As Integer, ByVal JedanRadnik As String, ByVal AUG As Boolean, ByRef sMessage As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements LineWin.SolreRel.ISolreRel.BeginUgovoriOD_GodisnjiFBH
             Return MyBase.Channel.BeginUgovoriOD_GodisnjiFBH(FirmaID, GodinaMjesecOd, GodinaMjesecDo, JedanRadnik, AUG, sMessage, callback, asyncState)
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndUgovoriOD_GodisnjiFBH(ByRef sMessage As String, ByVal result As System.IAsyncResult) As System.Data.DataSet
+        Public Function EndUgovoriOD_GodisnjiFBH(ByRef sMessage As String, ByVal result As System.IAsyncResult) As System.Data.DataSet Implements LineWin.SolreRel.ISolreRel.EndUgovoriOD_GodisnjiFBH
             Return MyBase.Channel.EndUgovoriOD_GodisnjiFBH(sMessage, result)
         End Function
         

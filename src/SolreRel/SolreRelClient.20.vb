@@ -483,7 +483,7 @@ Namespace SolreRel
         ''' <summary>
         ''' Passes Nothing as userState, like the other short Async overloads.
         ''' </summary>
-        Public Sub VOL_BrisiSTAAsync(ByVal FirmaID As String, ByVal StaID As Integer)
+        Public Overloads Sub VOL_BrisiSTAAsync(ByVal FirmaID As String, ByVal StaID As Integer)
             Me.VOL_BrisiSTAAsync(FirmaID, StaID, Nothing)
         End Sub
         

@@ -71,14 +71,14 @@ Namespace SolreRel
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function BeginUgovoriOD_GodisnjiFBH_Novi(ByVal FirmaID As String, ByVal GodinaMjesecOd As Integer, ByVal GodinaMjesecDo As Integer, ByVal JedanRadnik As String, ByRef sMessage As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Public Function BeginUgovoriOD_GodisnjiFBH_Novi(ByVal FirmaID As String, ByVal GodinaMjesecOd As Integer, ByVal GodinaMjesecDo As Integer, ByVal JedanRadnik As String, ByRef sMessage As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements LineWin.SolreRel.ISolreRel.BeginUgovoriOD_GodisnjiFBH_Novi
             ' Here sMessage only serves as input. The value the service writes back is available
             ' only from EndUgovoriOD_GodisnjiFBH_Novi.
             Return MyBase.Channel.BeginUgovoriOD_GodisnjiFBH_Novi(FirmaID, GodinaMjesecOd, GodinaMjesecDo, JedanRadnik, sMessage, callback, asyncState)
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndUgovoriOD_GodisnjiFBH_Novi(ByRef sMessage As String, ByVal result As System.IAsyncResult) As System.Data.DataSet
+        Public Function EndUgovoriOD_GodisnjiFBH_Novi(ByRef sMessage As String, ByVal result As System.IAsyncResult) As System.Data.DataSet Implements LineWin.SolreRel.ISolreRel.EndUgovoriOD_GodisnjiFBH_Novi
             Return MyBase.Channel.EndUgovoriOD_GodisnjiFBH_Novi(sMessage, result)
         End Function
         
@@ -146,12 +146,12 @@ Namespace SolreRel
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function BeginOsvjeziRadniStaz(ByVal FirmaID As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Public Function BeginOsvjeziRadniStaz(ByVal FirmaID As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements LineWin.SolreRel.ISolreRel.BeginOsvjeziRadniStaz
             Return MyBase.Channel.BeginOsvjeziRadniStaz(FirmaID, callback, asyncState)
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndOsvjeziRadniStaz(ByVal result As System.IAsyncResult) As String
+        Public Function EndOsvjeziRadniStaz(ByVal result As System.IAsyncResult) As String Implements LineWin.SolreRel.ISolreRel.EndOsvjeziRadniStaz
             Return MyBase.Channel.EndOsvjeziRadniStaz(result)
         End Function
         
@@ -200,14 +200,14 @@ Namespace SolreRel
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function BeginDodajOsnovicuSvimRadnicima(ByVal FirmaID As String, ByVal uZagID As Integer, ByVal iOsnovica As Short, ByVal nazivOsnovice As String, ByVal decIznos As Decimal, ByVal Vrsta As Short, ByVal plos_minuli As Short, ByVal plos_stim As Short, ByVal plos_vrsta As Short, ByVal plos_tip As Short, ByVal plos_stopa As Decimal, ByVal Godina_NoviObracun As Short, ByRef sMessage As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Public Function BeginDodajOsnovicuSvimRadnicima(ByVal FirmaID As String, ByVal uZagID As Integer, ByVal iOsnovica As Short, ByVal nazivOsnovice As String, ByVal decIznos As Decimal, ByVal Vrsta As Short, ByVal plos_minuli As Short, ByVal plos_stim As Short, ByVal plos_vrsta As Short, ByVal plos_tip As Short, ByVal plos_stopa As Decimal, ByVal Godina_NoviObracun As Short, ByRef sMessage As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements LineWin.SolreRel.ISolreRel.BeginDodajOsnovicuSvimRadnicima
             ' sMessage is an input at this point. The returned message is available only from
             ' EndDodajOsnovicuSvimRadnicima.
             Return MyBase.Channel.BeginDodajOsnovicuSvimRadnicima(FirmaID, uZagID, iOsnovica, nazivOsnovice, decIznos, Vrsta, plos_minuli, plos_stim, plos_vrsta, plos_tip, plos_stopa, Godina_NoviObracun, sMessage, callback, asyncState)
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndDodajOsnovicuSvimRadnicima(ByRef sMessage As String, ByVal result As System.IAsyncResult) As Boolean
+        Public Function EndDodajOsnovicuSvimRadnicima(ByRef sMessage As String, ByVal result As System.IAsyncResult) As Boolean Implements LineWin.SolreRel.ISolreRel.EndDodajOsnovicuSvimRadnicima
             Return MyBase.Channel.EndDodajOsnovicuSvimRadnicima(sMessage, result)
         End Function
         
@@ -283,12 +283,12 @@ Namespace SolreRel
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function BeginGetUserOdjeli(ByVal FirmaID As String, ByVal UserName As String, ByVal PlacePravo As Short, ByRef errMsg As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Public Function BeginGetUserOdjeli(ByVal FirmaID As String, ByVal UserName As String, ByVal PlacePravo As Short, ByRef errMsg As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements LineWin.SolreRel.ISolreRel.BeginGetUserOdjeli
             Return MyBase.Channel.BeginGetUserOdjeli(FirmaID, UserName, PlacePravo, errMsg, callback, asyncState)
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndGetUserOdjeli(ByRef errMsg As String, ByVal result As System.IAsyncResult) As String
+        Public Function EndGetUserOdjeli(ByRef errMsg As String, ByVal result As System.IAsyncResult) As String Implements LineWin.SolreRel.ISolreRel.EndGetUserOdjeli
             Return MyBase.Channel.EndGetUserOdjeli(errMsg, result)
         End Function
         
@@ -345,12 +345,12 @@ Namespace SolreRel
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function BeginGetUserOdjeli_ELI(ByVal FirmaID As String, ByVal UserName As String, ByVal PlacePravo As Short, ByRef errMsg As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Public Function BeginGetUserOdjeli_ELI(ByVal FirmaID As String, ByVal UserName As String, ByVal PlacePravo As Short, ByRef errMsg As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements LineWin.SolreRel.ISolreRel.BeginGetUserOdjeli_ELI
             Return MyBase.Channel.BeginGetUserOdjeli_ELI(FirmaID, UserName, PlacePravo, errMsg, callback, asyncState)
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndGetUserOdjeli_ELI(ByRef errMsg As String, ByVal result As System.IAsyncResult) As String
+        Public Function EndGetUserOdjeli_ELI(ByRef errMsg As String, ByVal result As System.IAsyncResult) As String Implements LineWin.SolreRel.ISolreRel.EndGetUserOdjeli_ELI
             Return MyBase.Channel.EndGetUserOdjeli_ELI(errMsg, result)
         End Function
         
@@ -405,12 +405,12 @@ Namespace SolreRel
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function BeginMaticnaEvidencija(ByVal FirmaID As String, ByVal RadnikID As String, ByVal isKnjiga As Boolean, ByRef sMessage As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Public Function BeginMaticnaEvidencija(ByVal FirmaID As String, ByVal RadnikID As String, ByVal isKnjiga As Boolean, ByRef sMessage As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements LineWin.SolreRel.ISolreRel.BeginMaticnaEvidencija
             Return MyBase.Channel.BeginMaticnaEvidencija(FirmaID, RadnikID, isKnjiga, sMessage, callback, asyncState)
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndMaticnaEvidencija(ByRef sMessage As String, ByVal result As System.IAsyncResult) As System.Data.DataSet
+        Public Function EndMaticnaEvidencija(ByRef sMessage As String, ByVal result As System.IAsyncResult) As System.Data.DataSet Implements LineWin.SolreRel.ISolreRel.EndMaticnaEvidencija
             Return MyBase.Channel.EndMaticnaEvidencija(sMessage, result)
         End Function
         
@@ -470,14 +470,14 @@ Namespace SolreRel
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function BeginTimeSheet_Novi(ByVal FirmaID As String, ByVal MJESEC As Integer, ByVal GODINA As Integer, ByVal DIO As Integer, ByVal Jezik As String, ByVal Vrijeme As String, ByRef sMessage As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Public Function BeginTimeSheet_Novi(ByVal FirmaID As String, ByVal MJESEC As Integer, ByVal GODINA As Integer, ByVal DIO As Integer, ByVal Jezik As String, ByVal Vrijeme As String, ByRef sMessage As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements LineWin.SolreRel.ISolreRel.BeginTimeSheet_Novi
             ' sMessage serves only as input here. The message written back by the service comes
             ' from EndTimeSheet_Novi.
             Return MyBase.Channel.BeginTimeSheet_Novi(FirmaID, MJESEC, GODINA, DIO, Jezik, Vrijeme, sMessage, callback, asyncState)
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndTimeSheet_Novi(ByRef sMessage As String, ByVal result As System.IAsyncResult) As System.Data.DataSet
+        Public Function EndTimeSheet_Novi(ByRef sMessage As String, ByVal result As System.IAsyncResult) As System.Data.DataSet Implements LineWin.SolreRel.ISolreRel.EndTimeSheet_Novi
             ' The IAsyncResult must be the one returned by BeginTimeSheet_Novi on this client's
             ' channel. Calling End blocks until that call completes.
             Return MyBase.Channel.EndTimeSheet_Novi(sMessage, result)

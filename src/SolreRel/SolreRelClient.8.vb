@@ -40,14 +40,14 @@ Namespace SolreRel
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function BeginOsnoviceSifrarnik_Snimi(ByVal FirmaID As String, ByVal xDS As System.Data.DataSet, ByVal isNew As Boolean, ByRef sMessage As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Public Function BeginOsnoviceSifrarnik_Snimi(ByVal FirmaID As String, ByVal xDS As System.Data.DataSet, ByVal isNew As Boolean, ByRef sMessage As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements LineWin.SolreRel.ISolreRel.BeginOsnoviceSifrarnik_Snimi
             ' sMessage is sent with the request. Its reply value is only available from
             ' EndOsnoviceSifrarnik_Snimi, so read it there and not after this call.
             Return MyBase.Channel.BeginOsnoviceSifrarnik_Snimi(FirmaID, xDS, isNew, sMessage, callback, asyncState)
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndOsnoviceSifrarnik_Snimi(ByRef sMessage As String, ByVal result As System.IAsyncResult) As Integer
+        Public Function EndOsnoviceSifrarnik_Snimi(ByRef sMessage As String, ByVal result As System.IAsyncResult) As Integer Implements LineWin.SolreRel.ISolreRel.EndOsnoviceSifrarnik_Snimi
             ' Call this once, with the IAsyncResult from the matching Begin call. It fills
             ' sMessage, returns the service's integer, and rethrows any fault or communication
             ' error from the call.
@@ -122,13 +122,13 @@ Namespace SolreRel
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function BeginOsnoviceSifrarnik_Brisi(ByVal FirmaID As String, ByVal iID As Integer, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Public Function BeginOsnoviceSifrarnik_Brisi(ByVal FirmaID As String, ByVal iID As Integer, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements LineWin.SolreRel.ISolreRel.BeginOsnoviceSifrarnik_Brisi
             ' There is no ByRef parameter, so the End call returns the only output.
             Return MyBase.Channel.BeginOsnoviceSifrarnik_Brisi(FirmaID, iID, callback, asyncState)
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndOsnoviceSifrarnik_Brisi(ByVal result As System.IAsyncResult) As String
+        Public Function EndOsnoviceSifrarnik_Brisi(ByVal result As System.IAsyncResult) As String Implements LineWin.SolreRel.ISolreRel.EndOsnoviceSifrarnik_Brisi
             Return MyBase.Channel.EndOsnoviceSifrarnik_Brisi(result)
         End Function
         
@@ -185,13 +185,13 @@ Namespace SolreRel
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function BeginDodaciSifrarnik_PopulateGrid(ByVal FirmaID As String, ByRef sMessage As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Public Function BeginDodaciSifrarnik_PopulateGrid(ByVal FirmaID As String, ByRef sMessage As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements LineWin.SolreRel.ISolreRel.BeginDodaciSifrarnik_PopulateGrid
             ' The sMessage reply is only read back by EndDodaciSifrarnik_PopulateGrid.
             Return MyBase.Channel.BeginDodaciSifrarnik_PopulateGrid(FirmaID, sMessage, callback, asyncState)
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndDodaciSifrarnik_PopulateGrid(ByRef sMessage As String, ByVal result As System.IAsyncResult) As System.Data.DataSet
+        Public Function EndDodaciSifrarnik_PopulateGrid(ByRef sMessage As String, ByVal result As System.IAsyncResult) As System.Data.DataSet Implements LineWin.SolreRel.ISolreRel.EndDodaciSifrarnik_PopulateGrid
             Return MyBase.Channel.EndDodaciSifrarnik_PopulateGrid(sMessage, result)
         End Function
         
@@ -251,12 +251,12 @@ Namespace SolreRel
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function BeginDodaciSifrarnik_Snimi(ByVal FirmaID As String, ByVal xDS As System.Data.DataSet, ByVal isNew As Boolean, ByRef sMessage As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Public Function BeginDodaciSifrarnik_Snimi(ByVal FirmaID As String, ByVal xDS As System.Data.DataSet, ByVal isNew As Boolean, ByRef sMessage As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements LineWin.SolreRel.ISolreRel.BeginDodaciSifrarnik_Snimi
             Return MyBase.Channel.BeginDodaciSifrarnik_Snimi(FirmaID, xDS, isNew, sMessage, callback, asyncState)
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndDodaciSifrarnik_Snimi(ByRef sMessage As String, ByVal result As System.IAsyncResult) As Integer
+        Public Function EndDodaciSifrarnik_Snimi(ByRef sMessage As String, ByVal result As System.IAsyncResult) As Integer Implements LineWin.SolreRel.ISolreRel.EndDodaciSifrarnik_Snimi
             Return MyBase.Channel.EndDodaciSifrarnik_Snimi(sMessage, result)
         End Function
         
@@ -314,12 +314,12 @@ Namespace SolreRel
         End Function
         
         <System.ComponentModel.EditorBrowsable(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function BeginDodaciSifrarnik_Brisi(ByVal FirmaID As String, ByVal iID As Integer, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Public Function BeginDodaciSifrarnik_Brisi(ByVal FirmaID As String, ByVal iID As Integer, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements LineWin.SolreRel.ISolreRel.BeginDodaciSifrarnik_Brisi
             Return MyBase.Channel.BeginDodaciSifrarnik_Brisi(FirmaID, iID, callback, asyncState)
         End Function
         
         <System.ComponentModel.EditorBrowsable(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndDodaciSifrarnik_Brisi(ByVal result As System.IAsyncResult) As String
+        Public Function EndDodaciSifrarnik_Brisi(ByVal result As System.IAsyncResult) As String Implements LineWin.SolreRel.ISolreRel.EndDodaciSifrarnik_Brisi
             Return MyBase.Channel.EndDodaciSifrarnik_Brisi(result)
         End Function
         
@@ -370,12 +370,12 @@ Namespace SolreRel
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function BeginKreditiSIfrarnik_PopulateGrid(ByVal FirmaID As String, ByRef sMessage As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Public Function BeginKreditiSIfrarnik_PopulateGrid(ByVal FirmaID As String, ByRef sMessage As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements LineWin.SolreRel.ISolreRel.BeginKreditiSIfrarnik_PopulateGrid
             Return MyBase.Channel.BeginKreditiSIfrarnik_PopulateGrid(FirmaID, sMessage, callback, asyncState)
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndKreditiSIfrarnik_PopulateGrid(ByRef sMessage As String, ByVal result As System.IAsyncResult) As System.Data.DataSet
+        Public Function EndKreditiSIfrarnik_PopulateGrid(ByRef sMessage As String, ByVal result As System.IAsyncResult) As System.Data.DataSet Implements LineWin.SolreRel.ISolreRel.EndKreditiSIfrarnik_PopulateGrid
             Return MyBase.Channel.EndKreditiSIfrarnik_PopulateGrid(sMessage, result)
         End Function
         
@@ -435,14 +435,14 @@ Namespace SolreRel
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function BeginKreditiSifrarnik_ImportExcel_Novi(ByVal FirmaID As String, ByVal DS As System.Data.DataSet, ByVal Nacin As Short, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Public Function BeginKreditiSifrarnik_ImportExcel_Novi(ByVal FirmaID As String, ByVal DS As System.Data.DataSet, ByVal Nacin As Short, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements LineWin.SolreRel.ISolreRel.BeginKreditiSifrarnik_ImportExcel_Novi
             ' There is no ByRef parameter, so all output comes from
             ' EndKreditiSifrarnik_ImportExcel_Novi.
             Return MyBase.Channel.BeginKreditiSifrarnik_ImportExcel_Novi(FirmaID, DS, Nacin, callback, asyncState)
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndKreditiSifrarnik_ImportExcel_Novi(ByVal result As System.IAsyncResult) As String
+        Public Function EndKreditiSifrarnik_ImportExcel_Novi(ByVal result As System.IAsyncResult) As String Implements LineWin.SolreRel.ISolreRel.EndKreditiSifrarnik_ImportExcel_Novi
             Return MyBase.Channel.EndKreditiSifrarnik_ImportExcel_Novi(result)
         End Function
         
@@ -502,7 +502,7 @@ Namespace SolreRel
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function BeginKreditiSifrarnik_Snimi(ByVal FirmaID As String, ByVal xDS As System.Data.DataSet, ByVal isNew As Boolean, ByRef sMessage As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Public Function BeginKreditiSifrarnik_Snimi(ByVal FirmaID As String, ByVal xDS As System.Data.DataSet, ByVal isNew As Boolean, ByRef sMessage As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements LineWin.SolreRel.ISolreRel.BeginKreditiSifrarnik_Snimi
             ' The sMessage reply must be read from the matching End call, not from this argument
             ' after Begin returns.
             Return MyBase.Channel.BeginKreditiSifrarnik_Snimi(FirmaID, xDS, isNew, sMessage, callback, asyncState)

@@ -1,8 +1,8 @@
 Imports LineWin
-Namespace Global.BelneRio.CloudAlati
+Namespace CloudAlati
 Partial Public Class CloudAlatiClient
-    Inherits System.ServiceModel.ClientBase(Of BelneRio.CloudAlati.ICloudAlati)
-    Implements BelneRio.CloudAlati.ICloudAlati
+    Inherits System.ServiceModel.ClientBase(Of LineWin.CloudAlati.ICloudAlati)
+    Implements LineWin.CloudAlati.ICloudAlati
 
     ''' <summary>
     ''' Each event belongs to the client instance, not to a single call, so a handler stays attached

@@ -10,7 +10,7 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace Global.BelneRio.CloudAlati
+Namespace CloudAlati
     
     ''' <summary>
     ''' Each class below carries the object array returned when one asynchronous service call

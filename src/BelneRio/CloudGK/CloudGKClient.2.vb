@@ -5,35 +5,35 @@ Imports LineWin
 Imports System
 Imports System.ServiceModel
 
-Namespace Global.BelneRio.CloudGK
+Namespace CloudGK
     
     Partial Public Class CloudGKClient
-        Inherits System.ServiceModel.ClientBase(Of BelneRio.CloudGK.ICloudGK)
-        Implements BelneRio.CloudGK.ICloudGK
+        Inherits System.ServiceModel.ClientBase(Of LineWin.CloudGK.ICloudGK)
+        Implements LineWin.CloudGK.ICloudGK
         
         ''' <summary>
         ''' Each operation has its own completion event and event-args type. A handler should check
         ''' Error and Cancelled on the event args before using any result they carry.
         ''' </summary>
-        Public Event ImportIzvoda_KnjizenjeServisomCompleted As System.EventHandler(Of BelneRio.CloudGK.ImportIzvoda_KnjizenjeServisomCompletedEventArgs)
+        Public Event ImportIzvoda_KnjizenjeServisomCompleted As System.EventHandler(Of LineWin.CloudGK.ImportIzvoda_KnjizenjeServisomCompletedEventArgs)
         
-        Public Event ImportIzvoda_KnjizenjeServisom2Completed As System.EventHandler(Of BelneRio.CloudGK.ImportIzvoda_KnjizenjeServisom2CompletedEventArgs)
+        Public Event ImportIzvoda_KnjizenjeServisom2Completed As System.EventHandler(Of LineWin.CloudGK.ImportIzvoda_KnjizenjeServisom2CompletedEventArgs)
         
-        Public Event PravilaIzvoda_SnimiCompleted As System.EventHandler(Of BelneRio.CloudGK.PravilaIzvoda_SnimiCompletedEventArgs)
+        Public Event PravilaIzvoda_SnimiCompleted As System.EventHandler(Of LineWin.CloudGK.PravilaIzvoda_SnimiCompletedEventArgs)
         
-        Public Event PravilaIzvoda_BrisiCompleted As System.EventHandler(Of BelneRio.CloudGK.PravilaIzvoda_BrisiCompletedEventArgs)
+        Public Event PravilaIzvoda_BrisiCompleted As System.EventHandler(Of LineWin.CloudGK.PravilaIzvoda_BrisiCompletedEventArgs)
         
-        Public Event StalnaRekapitulacijaCompleted As System.EventHandler(Of BelneRio.CloudGK.StalnaRekapitulacijaCompletedEventArgs)
+        Public Event StalnaRekapitulacijaCompleted As System.EventHandler(Of LineWin.CloudGK.StalnaRekapitulacijaCompletedEventArgs)
         
-        Public Event StalnaPlociceCompleted As System.EventHandler(Of BelneRio.CloudGK.StalnaPlociceCompletedEventArgs)
+        Public Event StalnaPlociceCompleted As System.EventHandler(Of LineWin.CloudGK.StalnaPlociceCompletedEventArgs)
         
-        Public Event PovratNaloga_StalnaCompleted As System.EventHandler(Of BelneRio.CloudGK.PovratNaloga_StalnaCompletedEventArgs)
+        Public Event PovratNaloga_StalnaCompleted As System.EventHandler(Of LineWin.CloudGK.PovratNaloga_StalnaCompletedEventArgs)
         
-        Public Event Preknjizavanje_PopulateGridCompleted As System.EventHandler(Of BelneRio.CloudGK.Preknjizavanje_PopulateGridCompletedEventArgs)
+        Public Event Preknjizavanje_PopulateGridCompleted As System.EventHandler(Of LineWin.CloudGK.Preknjizavanje_PopulateGridCompletedEventArgs)
         
-        Public Event Preknjizavanje_SnimiCompleted As System.EventHandler(Of BelneRio.CloudGK.Preknjizavanje_SnimiCompletedEventArgs)
+        Public Event Preknjizavanje_SnimiCompleted As System.EventHandler(Of LineWin.CloudGK.Preknjizavanje_SnimiCompletedEventArgs)
         
-        Public Event Preknjizavanje_BrisiCompleted As System.EventHandler(Of BelneRio.CloudGK.Preknjizavanje_BrisiCompletedEventArgs)
+        Public Event Preknjizavanje_BrisiCompleted As System.EventHandler(Of LineWin.CloudGK.Preknjizavanje_BrisiCompletedEventArgs)
         
         ''' <summary>
         ''' Uses the plain AsyncCompletedEventArgs, so handlers get only Error, Cancelled and
@@ -45,17 +45,17 @@ Namespace Global.BelneRio.CloudGK
         ''' This variant has its own event-args type, separate from the one above, so handlers of
         ''' the two events are not interchangeable.
         ''' </summary>
-        Public Event Preknjizavanje_Preknjizi_SaPorukomCompleted As System.EventHandler(Of BelneRio.CloudGK.Preknjizavanje_Preknjizi_SaPorukomCompletedEventArgs)
+        Public Event Preknjizavanje_Preknjizi_SaPorukomCompleted As System.EventHandler(Of LineWin.CloudGK.Preknjizavanje_Preknjizi_SaPorukomCompletedEventArgs)
         
-        Public Event Stalna_Izvjestaj5PoljaCompleted As System.EventHandler(Of BelneRio.CloudGK.Stalna_Izvjestaj5PoljaCompletedEventArgs)
+        Public Event Stalna_Izvjestaj5PoljaCompleted As System.EventHandler(Of LineWin.CloudGK.Stalna_Izvjestaj5PoljaCompletedEventArgs)
         
-        Public Event GlavnaKnjiga_StatistikaCompleted As System.EventHandler(Of BelneRio.CloudGK.GlavnaKnjiga_StatistikaCompletedEventArgs)
+        Public Event GlavnaKnjiga_StatistikaCompleted As System.EventHandler(Of LineWin.CloudGK.GlavnaKnjiga_StatistikaCompletedEventArgs)
         
-        Public Event GK_ZatvaranjeRacunaCompleted As System.EventHandler(Of BelneRio.CloudGK.GK_ZatvaranjeRacunaCompletedEventArgs)
+        Public Event GK_ZatvaranjeRacunaCompleted As System.EventHandler(Of LineWin.CloudGK.GK_ZatvaranjeRacunaCompletedEventArgs)
         
-        Public Event GK_Rucno_PartneriCompleted As System.EventHandler(Of BelneRio.CloudGK.GK_Rucno_PartneriCompletedEventArgs)
+        Public Event GK_Rucno_PartneriCompleted As System.EventHandler(Of LineWin.CloudGK.GK_Rucno_PartneriCompletedEventArgs)
         
-        Public Event GK_Rucno_RacuniCompleted As System.EventHandler(Of BelneRio.CloudGK.GK_Rucno_RacuniCompletedEventArgs)
+        Public Event GK_Rucno_RacuniCompleted As System.EventHandler(Of LineWin.CloudGK.GK_Rucno_RacuniCompletedEventArgs)
         
     End Class
     

@@ -5,11 +5,11 @@ Imports LineWin
 Imports System
 Imports System.ComponentModel
 
-Namespace Global.BelneRio.CloudGK
+Namespace CloudGK
     
     Partial Public Class CloudGKClient
-        Inherits System.ServiceModel.ClientBase(Of BelneRio.CloudGK.ICloudGK)
-        Implements BelneRio.CloudGK.ICloudGK
+        Inherits System.ServiceModel.ClientBase(Of LineWin.CloudGK.ICloudGK)
+        Implements LineWin.CloudGK.ICloudGK
         
         ''' <summary>
         ''' Completion events for the background calls. Each handler gets the client as sender and

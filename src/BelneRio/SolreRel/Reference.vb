@@ -7,7 +7,7 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace Global.BelneRio.SolreRel
+Namespace SolreRel
 
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _

@@ -3,11 +3,11 @@ Imports System.ComponentModel
 Imports System.Xml.Serialization
 Imports System.ServiceModel
 
-Namespace Global.BelneRio.SolreRel
+Namespace SolreRel
     
     Partial Public Class SolreRelClient
-        Inherits System.ServiceModel.ClientBase(Of BelneRio.SolreRel.ISolreRel)
-        Implements BelneRio.SolreRel.ISolreRel
+        Inherits System.ServiceModel.ClientBase(Of LineWin.SolreRel.ISolreRel)
+        Implements LineWin.SolreRel.ISolreRel
         
         Public Event Statistika_DodaciCompleted As EventHandler(Of Statistika_DodaciCompletedEventArgs)
         
