@@ -84,11 +84,6 @@ Partial Public Class BuildPonudeForm
     ''' Starts at 0 until assigned.
     ''' </summary>
     Dim myRowIndex As Int32
-    ''' <summary>
-    ''' The $ type character declares each of these as String. Both start as Nothing, not as an
-    ''' empty string.
-    ''' </summary>
-    Dim putDoXMLZag$, putDoXMLSta$
 
     ''' <summary>
     ''' Each name has its own As clause, so dsTLV is a DataSet and dvTLV is a DataView. Both are
@@ -96,10 +91,6 @@ Partial Public Class BuildPonudeForm
     ''' </summary>
     Dim dvTLV As DataView
 
-    ''' <summary>
-    ''' The $ suffix makes this a String. It starts as Nothing until a value is assigned.
-    ''' </summary>
-    Dim _Konto$
     ''' <summary>
     ''' Both IDs start at 0 until a value is assigned.
     ''' </summary>

@@ -464,7 +464,6 @@ Partial Public Class CjenDobavBeldeliaForm
 #Region "Asinhrono popunjavanje prometa i nabavke"
 
 
-    Private Delegate Sub ExecuteDelegat(ZaSifru As String)
     Private Sub PopulateGridovaProdaje_Nabavke_Async(ZaSifru As String)
         Dim WriteToDBAsync As New ExecuteDelegat(AddressOf PopulateGridovaProdaje_Nabavke_DrugiThread)
         ' The delegate is passed as the async state. The callback does nothing with it, so results

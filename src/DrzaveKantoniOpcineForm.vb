@@ -144,12 +144,6 @@ Partial Public Class DrzaveKantoniOpcineForm
     Private dvKantoni As DataView
     Private dvOpcine As DataView
 
-    Private myTip1 As String
-    Private myTip11 As String
-    Private myTip2 As String
-    Private myTip22 As String
-    Private myTip3 As String
-    Private myTip33 As String
 
     ''' <summary>
     ''' These start at 0, so code reading them must treat 0 as a possible value when no row has been

@@ -75,13 +75,10 @@ Partial Public Class GKKUFKIFForm
     Friend WithEvents txtGalrania2 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents colPIB As DevExpress.XtraGrid.Columns.GridColumn
 
-    Dim putDoXML As String
     ''' <summary>
     ''' MyID and MyIndex start at 0. Code that treats 0 as "no entry" must never also get 0 as a
     ''' real value.
     ''' </summary>
     Dim MyID As Integer
-    Dim MyIndex As Integer
-    Dim isBojaMode As Boolean
 
 End Class

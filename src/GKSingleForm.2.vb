@@ -4,7 +4,6 @@ Imports System.ComponentModel
 Partial Public Class GKSingleForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Delegate Sub ToDoDelegat()
 
     Public WriteOnly Property IsNew As Boolean
         Set(value As Boolean)

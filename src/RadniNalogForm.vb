@@ -69,7 +69,6 @@ Partial Public Class RadniNalogForm
     Dim isLockedWindow As Boolean
     Dim isNew As Boolean 'Oznacava da li je novi dokument ili je postojeci
     Dim isLoading As Boolean
-    Dim putDoXMLFas As String
 
     Dim dtZagArtikal As DataTable 'Tabla koja nosi artikal po kome se dodaje vrijednost
     Dim dvTLV As DataView

@@ -3,12 +3,6 @@ Imports System.Data.SqlClient
 Partial Public Class classPOSKasa
     Implements IDisposable
 
-#Region "Properties"
-
-    Public Property Kasa As Short
-    Public Property Skladiste As Short
-
-#End Region
 
 
 

@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class ALFiskAdresarReport
     Inherits DevExpress.XtraReports.UI.XtraReport
@@ -311,4 +310,3 @@ Partial Class ALFiskAdresarReport
     Friend WithEvents lblUgovorIBFU As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents lblDrzava As DevExpress.XtraReports.UI.XRLabel
 End Class
-End Namespace

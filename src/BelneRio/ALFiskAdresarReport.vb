@@ -1,6 +1,5 @@
 Imports LineWin
 Imports DevExpress.XtraPrinting
-Namespace Global.BelneRio
 Public Class ALFiskAdresarReport
 
     Sub New(ByVal Firma As String, ByVal Adresa As String, ByVal ZipGrad As String, ByVal Ugovor As String, ByVal IBFU As String, ByVal DrzavaIme As String)
@@ -32,4 +31,3 @@ Public Class ALFiskAdresarReport
     End Sub
 
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 Partial Class ArtikliForm
     Inherits DevExpress.XtraEditors.XtraForm
 
@@ -2139,4 +2138,3 @@ Partial Class ArtikliForm
     End Sub
 
 End Class
-End Namespace

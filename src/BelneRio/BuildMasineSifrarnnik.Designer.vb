@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class BuildMasineSifrarnnik
     Inherits DevExpress.XtraEditors.XtraForm
@@ -418,4 +417,3 @@ Partial Class BuildMasineSifrarnnik
     Friend WithEvents ceCijena As DevExpress.XtraEditors.CalcEdit
     Friend WithEvents col_Cijena As DevExpress.XtraGrid.Columns.GridColumn
 End Class
-End Namespace

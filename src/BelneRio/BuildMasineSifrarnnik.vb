@@ -1,12 +1,11 @@
 Imports LineWin
-Imports BelneRio.modPomocneFunkcije
-Imports BelneRio.modConstants
+Imports LineWin.modPomocneFunkcije
+Imports LineWin.modConstants
 Imports DevExpress.XtraEditors.Controls
 Imports DevExpress.XtraGrid.Views.Grid
 Imports DevExpress.Data
 Imports DevExpress.XtraPrinting
 
-Namespace Global.BelneRio
 Public Class BuildMasineSifrarnnik
 
     Private isNew As Boolean
@@ -461,4 +460,3 @@ Public Class BuildMasineSifrarnnik
     End Sub
 
 End Class
-End Namespace

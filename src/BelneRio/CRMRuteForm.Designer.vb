@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class CRMRuteForm
     Inherits DevExpress.XtraEditors.XtraForm
@@ -939,4 +938,3 @@ Partial Class CRMRuteForm
     Friend WithEvents PrintGControl As DevExpress.XtraPrinting.PrintingSystem
     Friend WithEvents PrintableComponent As DevExpress.XtraPrinting.PrintableComponentLink
 End Class
-End Namespace

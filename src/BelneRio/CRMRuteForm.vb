@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 Public Class CRMRuteForm
 
     Private dsSource As New DataSet("RuteDS")
@@ -648,4 +647,3 @@ Public Class CRMRuteForm
     End Sub
 
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class CRMTipoviVrste
     Inherits DevExpress.XtraEditors.XtraForm
@@ -475,4 +474,3 @@ Partial Class CRMTipoviVrste
     Friend WithEvents PrintGControl As DevExpress.XtraPrinting.PrintingSystem
     Friend WithEvents PrintableComponentLink1 As DevExpress.XtraPrinting.PrintableComponentLink
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 Public Class CRMTipoviVrste
 
     ''' <summary>
@@ -309,4 +308,3 @@ Public Class CRMTipoviVrste
 
 
 End Class
-End Namespace

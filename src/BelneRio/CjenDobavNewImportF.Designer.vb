@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class CjenDobavNewImportF
     Inherits DevExpress.XtraEditors.XtraForm
@@ -143,4 +142,3 @@ Partial Class CjenDobavNewImportF
     Friend WithEvents btnImportCjenovnika As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents btnIzlaz As DevExpress.XtraEditors.SimpleButton
 End Class
-End Namespace

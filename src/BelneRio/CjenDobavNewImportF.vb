@@ -18,7 +18,6 @@ Imports System.Text
 
 #End Region ' Imports
 
-Namespace Global.BelneRio
 
 Public Class CjenDobavNewImportF
 
@@ -802,4 +801,3 @@ Public Class CjenDobavNewImportF
 #End Region '/ BTN
 
 End Class
-End Namespace

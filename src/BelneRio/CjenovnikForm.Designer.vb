@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 Partial Class CjenovnikForm
     Inherits DevExpress.XtraEditors.XtraForm
 
@@ -54,4 +53,3 @@ Partial Class CjenovnikForm
     Friend WithEvents lblAtraktivanDo As DevExpress.XtraEditors.LabelControl
     Friend WithEvents deAtraktivanDo As DevExpress.XtraEditors.DateEdit
 End Class
-End Namespace

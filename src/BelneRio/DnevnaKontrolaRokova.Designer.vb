@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class DnevnaKontrolaRokova
     Inherits DevExpress.XtraEditors.XtraForm
@@ -374,4 +373,3 @@ Partial Class DnevnaKontrolaRokova
     Friend WithEvents colRMS_SIFRA As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents colART_NAZIV As DevExpress.XtraGrid.Columns.GridColumn
 End Class
-End Namespace

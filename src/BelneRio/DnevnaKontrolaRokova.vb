@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 Public Class DnevnaKontrolaRokova
     ''' <summary>
     ''' Stays True until the first load finishes, so focus changes during Load do not start a second
@@ -166,4 +165,3 @@ Public Class DnevnaKontrolaRokova
     End Sub
 
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class ExtraPrintForm
     Inherits DevExpress.XtraEditors.XtraForm
@@ -929,4 +928,3 @@ Partial Class ExtraPrintForm
     Friend WithEvents GridColumn5 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents colDatum As DevExpress.XtraGrid.Columns.GridColumn
 End Class
-End Namespace

@@ -1,7 +1,6 @@
 Imports LineWin
 Imports DevExpress.XtraEditors.Controls
 
-Namespace Global.BelneRio
 ''' <summary>
 ''' Lists the extra charges for the date in cboDatum and edits them in place. While PNL is visible
 ''' the form is in edit mode: btnPrintaj saves and btnIzlaz cancels instead of printing and closing.
@@ -692,4 +691,3 @@ Public Class ExtraPrintForm
     End Sub
 
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class FaktureWizardStavki
     Inherits DevExpress.XtraEditors.XtraForm
@@ -560,4 +559,3 @@ Partial Class FaktureWizardStavki
     Friend WithEvents colART_RANG As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents ceSamoArtikliKojeJeKupovao As DevExpress.XtraEditors.CheckEdit
 End Class
-End Namespace

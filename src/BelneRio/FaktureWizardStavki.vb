@@ -1,7 +1,6 @@
 Imports LineWin
 Imports DevExpress.XtraGrid.Views.Grid
 Imports DevExpress.XtraGrid.Views.Base
-Namespace Global.BelneRio
 Public Class FaktureWizardStavki
 
     Friend uZag As Integer
@@ -361,4 +360,3 @@ Public Class FaktureWizardStavki
 #End Region
 
 End Class
-End Namespace

@@ -9,49 +9,10 @@ Imports System.Windows.Forms
 Imports DevExpress.XtraPrinting
 Imports System.IO
 
-Namespace Global.BelneRio
 Partial Public Class FiskalizacijaForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Dim myID, myRowIndex As Integer
 
-    Friend WithEvents GView As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents colID As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colPARTNER As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colP_NAZIV As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colIBFU As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colMJESTO As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colUGOVOR As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colDAT_FIS As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colDAT_DEF As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colSTATUS As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colNAPOMENA As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents lblPartner As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents lbnPartner As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents txtPartner As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents PrintableComponentLink1 As DevExpress.XtraPrinting.PrintableComponentLink
-    Friend WithEvents txtMjesto As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents lblIBFU As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents txtIBFU As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents lblUgovor As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents txtUgovor As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents lblDatumFiskalizacije As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents deDatumFiskalizacije As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents lblDatumDefiskalizacije As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents deDatumDefiskalizacije As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents cboStatus As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents txtNapomena As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents colUSERNAME As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colDATUM_VRIJEME As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents txtRBRP As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents colRBRP As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents txtServisNapomena As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents colSERVISNAPOMENA As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents deServisDatum As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents colSERVISDATUM As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents txtPrioritet As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents colPRIORITET As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents REC As DevExpress.XtraRichEdit.RichEditControl
 
 
     Private Sub Printaj()
@@ -536,4 +497,3 @@ Partial Public Class FiskalizacijaForm
     End Sub
 
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class FrontDeskForm
     Inherits DevExpress.XtraEditors.XtraForm
@@ -649,4 +648,3 @@ Partial Class FrontDeskForm
     Friend WithEvents cmdDatum As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents PrintableComponentLink2 As DevExpress.XtraPrinting.PrintableComponentLink
 End Class
-End Namespace

@@ -3,7 +3,6 @@ Imports DevExpress.XtraScheduler
 Imports DevExpress.XtraReports.UI
 
 
-Namespace Global.BelneRio
 Public Class FrontDeskForm
 #Region "Constants/Variables"
   Private isLoading As Boolean = True
@@ -1278,4 +1277,3 @@ Public Class FrontDeskForm
 #End Region
 
 End Class
-End Namespace

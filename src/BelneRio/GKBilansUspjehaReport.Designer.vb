@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class GKBilansUspjehaReport
     Inherits DevExpress.XtraReports.UI.XtraReport
@@ -31,7 +30,7 @@ Partial Class GKBilansUspjehaReport
         Me.fldBOLDE = New DevExpress.XtraReports.UI.XRLabel()
         Me.TopMargin = New DevExpress.XtraReports.UI.TopMarginBand()
         Me.BottomMargin = New DevExpress.XtraReports.UI.BottomMarginBand()
-        Me.DS_Reports1 = New BelneRio.DS_Reports()
+        Me.DS_Reports1 = New LineWin.DS_Reports()
         Me.ReportHeader = New DevExpress.XtraReports.UI.ReportHeaderBand()
         Me.XrLabel39 = New DevExpress.XtraReports.UI.XRLabel()
         Me.XrLabel32 = New DevExpress.XtraReports.UI.XRLabel()
@@ -1043,4 +1042,3 @@ Partial Class GKBilansUspjehaReport
     Friend WithEvents XrLabel40 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents fldBOLDE As DevExpress.XtraReports.UI.XRLabel
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 Public Class GKBilansUspjehaReport
 
     Public Sub New(OdDat As Date, Dodat As Date)
@@ -101,4 +100,3 @@ Public Class GKBilansUspjehaReport
 
     End Sub
 End Class
-End Namespace

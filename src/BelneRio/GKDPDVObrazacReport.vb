@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 Partial Public Class GKDPDVObrazacReport
     Inherits DevExpress.XtraReports.UI.XtraReport
 
@@ -35,7 +34,7 @@ Partial Public Class GKDPDVObrazacReport
     Friend WithEvents lblDanOd1 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents lblGodinaDo4 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents lblGodinaDo3 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents Izvjestaji1 As BelneRio.Izvjestaji
+    Friend WithEvents Izvjestaji1 As LineWin.Izvjestaji
     Friend WithEvents XrLabel109 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents XrLabel110 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents XrLabel111 As DevExpress.XtraReports.UI.XRLabel
@@ -173,4 +172,3 @@ Partial Public Class GKDPDVObrazacReport
     End Sub
 
 End Class
-End Namespace

@@ -9,34 +9,13 @@ Imports DevExpress.XtraSplashScreen
 Imports System.IO
 Imports System.Threading
 
-Imports BelneRio.CloudGK
+Imports LineWin.CloudGK
 Imports System.Linq
 
-Namespace Global.BelneRio
 Partial Public Class GKDnevniForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents GCC As DevExpress.XtraGrid.GridControl
-    Friend WithEvents GView As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents colGKM_ID As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colGKM_KONTO As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colGKM_PARTNER As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colGKM_DOK As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colGKM_DATDOK As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colGKM_DUGUJE As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colGKM_POTRAZUJE As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colGKM_OPIS As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colGKM_DDC As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colPARTNER As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents GCCTree As DevExpress.XtraGrid.GridControl
-    Friend WithEvents GViewTree As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents collGKM_DATNALOG As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents collLokalniID As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents col_DOCFLAG As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents collGKM_GODINA As DevExpress.XtraGrid.Columns.GridColumn
 
-    Dim myPRIKAZ As Short
-    Dim SnimiGKDnevniThread As Thread
 
 
     Private Sub cm_new_Click(sender As Object, e As EventArgs) Handles cm_new.Click
@@ -530,4 +509,3 @@ Partial Public Class GKDnevniForm
     End Sub
 
 End Class
-End Namespace

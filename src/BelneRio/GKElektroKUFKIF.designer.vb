@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class GKElektroKUFKIF
     Inherits DevExpress.XtraEditors.XtraForm
@@ -353,4 +352,3 @@ Partial Class GKElektroKUFKIF
     Friend WithEvents PrintPodZbir As DevExpress.XtraEditors.RadioGroup
     Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
 End Class
-End Namespace

@@ -1,11 +1,10 @@
 Imports LineWin
 Imports System.ServiceModel
-Imports BelneRio.CloudGK
+Imports LineWin.CloudGK
 Imports System.IO
 Imports DevExpress.XtraReports.UI
 
 
-Namespace Global.BelneRio
 Public Class GKElektroKUFKIF
 
     ''' <summary>
@@ -998,4 +997,3 @@ Public Class GKElektroKUFKIF
 
  
 End Class
-End Namespace

@@ -5,9 +5,9 @@ Imports LineWin
 #End Region
 
 #Region "Imports"
-Imports BelneRio.Shared
+Imports LineWin.Shared
 Imports System.ServiceModel
-Imports BelneRio.CloudDocumentManager
+Imports LineWin.CloudDocumentManager
 Imports System.IO
 Imports Microsoft.Win32
 Imports DevExpress.XtraRichEdit
@@ -16,40 +16,11 @@ Imports DevExpress.XtraScheduler.Dialogs
 Imports DevExpress.XtraBars.Ribbon
 #End Region
 
-Namespace Global.BelneRio
 Partial Public Class GKGodisnjiObrasciForm
     Inherits DevExpress.XtraEditors.XtraForm
 
 #Region "Declarations"
-    Dim myTitile As String
 
-    Friend WithEvents dePeriodDo As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents dePeriodOd As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents ceBU As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents ceBS As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents ceGotivisnkiTokovi As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents ceGotivisnkiIndirektna As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents budzet_BilansStanja As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents budzet_RacunPrihodaRashoda As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents budzet_KapitalniIzdaciFinansiranje As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents budzet_IzvrsenjeBudzeta As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents budzet_NovcaniTokovi As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents budzet_PosebniPlace As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents budzet_A_OstaliStalna As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents budzet_Obrazac1 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents budzet_Obrazac8 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents budzet_Obrazac7 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents budzet_Obrazac4 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents budzet_Obrazac3 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents budzet_Obrazac2 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents bn_Rashodi_FFS As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents bn_Prihodi_FFS As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents bn_Rashodi_Konsolidovani As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents bn_Prihodi_Konsolidovani As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents txtBudgetNapomena As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents ceBudgetKonta As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents cboGodina As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents SaveFD As System.Windows.Forms.SaveFileDialog
 
 #End Region
 
@@ -530,4 +501,3 @@ Partial Public Class GKGodisnjiObrasciForm
 #End Region
 
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class GKGotovinskiIndirektna
     Inherits DevExpress.XtraReports.UI.XtraReport
@@ -62,7 +61,7 @@ Partial Class GKGotovinskiIndirektna
         Me.XrLabel24 = New DevExpress.XtraReports.UI.XRLabel()
         Me.txtTitle = New DevExpress.XtraReports.UI.XRLabel()
         Me.lblPeriod = New DevExpress.XtraReports.UI.XRLabel()
-        Me.DS_Reports1 = New BelneRio.DS_Reports()
+        Me.DS_Reports1 = New LineWin.DS_Reports()
         Me.PageFooter = New DevExpress.XtraReports.UI.PageFooterBand()
         Me.XrPageInfo1 = New DevExpress.XtraReports.UI.XRPageInfo()
         Me.XrLabel36 = New DevExpress.XtraReports.UI.XRLabel()
@@ -999,7 +998,7 @@ Partial Class GKGotovinskiIndirektna
     Friend WithEvents TopMargin As DevExpress.XtraReports.UI.TopMarginBand
     Friend WithEvents BottomMargin As DevExpress.XtraReports.UI.BottomMarginBand
     Friend WithEvents ReportHeader As DevExpress.XtraReports.UI.ReportHeaderBand
-    Friend WithEvents DS_Reports1 As BelneRio.DS_Reports
+    Friend WithEvents DS_Reports1 As LineWin.DS_Reports
     Friend WithEvents txtTitle As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents lblPeriod As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents fldPRE As DevExpress.XtraReports.UI.XRLabel
@@ -1068,4 +1067,3 @@ Partial Class GKGotovinskiIndirektna
     Friend WithEvents XrLabel28 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents XrLabel6 As DevExpress.XtraReports.UI.XRLabel
 End Class
-End Namespace

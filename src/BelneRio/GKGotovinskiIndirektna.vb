@@ -3,7 +3,6 @@ Imports DevExpress.XtraReports.UI
 Imports DevExpress.XtraPrinting
 Imports System.Drawing.Printing
 
-Namespace Global.BelneRio
 Public Class GKGotovinskiIndirektna
 
 
@@ -14,7 +13,7 @@ Public Class GKGotovinskiIndirektna
 
         Dim ds As DataSet = New DataSet()
         Dim prErrorText As String = String.Empty
-        Dim cloud = New BelneRio.CloudGK.CloudGKClient
+        Dim cloud = New LineWin.CloudGK.CloudGKClient
         cloud.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
         cloud.ClientCredentials.UserName.Password = gAutoLoginPassword
         cloud.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudGK"))
@@ -98,4 +97,3 @@ Public Class GKGotovinskiIndirektna
         End Try
     End Sub
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class GKGotovinskiTokovi
     Inherits DevExpress.XtraReports.UI.XtraReport
@@ -60,7 +59,7 @@ Partial Class GKGotovinskiTokovi
         Me.XrLabel24 = New DevExpress.XtraReports.UI.XRLabel()
         Me.txtTitle = New DevExpress.XtraReports.UI.XRLabel()
         Me.lblPeriod = New DevExpress.XtraReports.UI.XRLabel()
-        Me.DS_Reports1 = New BelneRio.DS_Reports()
+        Me.DS_Reports1 = New LineWin.DS_Reports()
         Me.PageFooter = New DevExpress.XtraReports.UI.PageFooterBand()
         Me.XrPageInfo1 = New DevExpress.XtraReports.UI.XRPageInfo()
         Me.XrLabel36 = New DevExpress.XtraReports.UI.XRLabel()
@@ -951,7 +950,7 @@ Partial Class GKGotovinskiTokovi
     Friend WithEvents TopMargin As DevExpress.XtraReports.UI.TopMarginBand
     Friend WithEvents BottomMargin As DevExpress.XtraReports.UI.BottomMarginBand
     Friend WithEvents ReportHeader As DevExpress.XtraReports.UI.ReportHeaderBand
-    Friend WithEvents DS_Reports1 As BelneRio.DS_Reports
+    Friend WithEvents DS_Reports1 As LineWin.DS_Reports
     Friend WithEvents txtTitle As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents lblPeriod As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents fldPRE As DevExpress.XtraReports.UI.XRLabel
@@ -1017,4 +1016,3 @@ Partial Class GKGotovinskiTokovi
     Friend WithEvents XrLabel38 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents XrLabel3 As DevExpress.XtraReports.UI.XRLabel
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 Public Class GKGotovinskiTokovi
     Sub New(ByVal OdDat As Date, ByVal Dodat As Date)
 
@@ -105,4 +104,3 @@ Public Class GKGotovinskiTokovi
         End Try
     End Sub
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 Partial Class GKKUFKIFForm
     Inherits DevExpress.XtraEditors.XtraForm
 
@@ -1440,4 +1439,3 @@ Partial Class GKKUFKIFForm
 
     End Sub
 End Class
-End Namespace

@@ -1,49 +1,17 @@
 Imports LineWin
 Imports DevExpress.XtraEditors
-Imports BelneRio.WCFSupplychain_class
-Imports BelneRio.modPomocneFunkcije
-Imports BelneRio.modMain
-Imports BelneRio.modConstants
-Imports BelneRio.CloudGK
+Imports LineWin.WCFSupplychain_class
+Imports LineWin.modPomocneFunkcije
+Imports LineWin.modMain
+Imports LineWin.modConstants
+Imports LineWin.CloudGK
 
-Namespace Global.BelneRio
 Partial Public Class GKKUFKIFForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents GView As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents colID As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colRBR As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colDOK As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colPARTNER As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colIZNOS As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents btnPrintaj As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents deDoDatuma As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents deOdDatuma As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents colDATNALOG As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colGKM_DDC As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents LookUpGrad As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents cboPeriodi As DevExpress.XtraEditors.ComboBoxEdit
-    Friend WithEvents colP_SIFRA As DevExpress.XtraGrid.Columns.GridColumn
 
-    ''' <summary>
-    ''' Sent to the comparison service and used in email subjects. It also chooses the payment order
-    ''' layout.
-    ''' </summary>
-    Friend MyPosiljalac As String
 
-    Private isLoading As Boolean
-    Private nizPerioda() As String
 
-    ''' <summary>
-    ''' These hold the focused invoice's email data between the click and the dialog callback.
-    ''' </summary>
-    Private _partnerEmail As String
-    Private _DDC As String
-    Private _DocName As String
-    Private _KufKif As String
-    Private _Partner As String
-    Private _Subject As String
-    Private _Body As String
 
     Private Sub cm_usporediGK_Click(sender As Object, e As EventArgs) Handles cm_usporediGK.Click
         Dim MyDatumNaloga As Date = Nothing
@@ -326,4 +294,3 @@ Partial Public Class GKKUFKIFForm
     End Sub
 
 End Class
-End Namespace

@@ -9,7 +9,6 @@ Imports DevExpress.XtraPrinting
 Imports DevExpress.XtraGrid
 Imports System.Drawing.Printing
 
-Namespace Global.BelneRio
 Partial Public Class GKSingleReal
     Inherits DevExpress.XtraEditors.XtraForm
 
@@ -422,4 +421,3 @@ Partial Public Class GKSingleReal
     End Sub
 
 End Class
-End Namespace

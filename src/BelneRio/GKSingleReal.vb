@@ -1,37 +1,10 @@
 Imports LineWin
 #Disable Warning BC42105, BC42106, BC42107, BC42322
-Namespace Global.BelneRio
 Partial Public Class GKSingleReal
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private _TipKonta As String
-    Private _isLoading As Boolean
-    Private _oldValue As String
 
-    Private _IsNew As Boolean
-    Private partnerKnjigaKUF As Short
-    Private oldOsnovica As Decimal
 
-    Friend WithEvents MruOpisKnjizenja As DevExpress.XtraEditors.MRUEdit
-    Friend WithEvents txtDokument As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents deDatumDok As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents txtPartner As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents cePotrazuje As DevExpress.XtraEditors.CalcEdit
-    Friend WithEvents ceDuguje As DevExpress.XtraEditors.CalcEdit
-    Friend WithEvents GCPDV As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents LookUpGrad As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents lblMjestoIzdavanja As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents ceOsnovicaUlaz As DevExpress.XtraEditors.CalcEdit
-    Friend WithEvents lblOsnovicaUlaz As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LookUpPDVKnjiga As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents ceOsnovicaIzlaz As DevExpress.XtraEditors.CalcEdit
-    Friend WithEvents cePDVIznos As DevExpress.XtraEditors.CalcEdit
-    Friend WithEvents lblOsnovicaIzlaz As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents txtDPODani As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents lblPDVIznos As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents deDPODatum As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents cboUsluga As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents cboObjekat As DevExpress.XtraEditors.LookUpEdit
 
     Private Sub cePotrazuje_LostFocus(sender As Object, e As EventArgs) Handles cePotrazuje.LostFocus
 
@@ -265,5 +238,4 @@ Partial Public Class GKSingleReal
     End Function
 
 End Class
-End Namespace
 #Enable Warning BC42105, BC42106, BC42107, BC42322

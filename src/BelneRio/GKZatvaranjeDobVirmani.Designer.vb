@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class GKZatvaranjeDobVirmani
     Inherits DevExpress.XtraEditors.XtraForm
@@ -341,4 +340,3 @@ Partial Class GKZatvaranjeDobVirmani
     Friend WithEvents colBanka As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents colbankaRAcun As DevExpress.XtraGrid.Columns.GridColumn
 End Class
-End Namespace

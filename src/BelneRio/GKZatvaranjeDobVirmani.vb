@@ -1,10 +1,9 @@
 Imports LineWin
-Imports BelneRio.modPomocneFunkcije
+Imports LineWin.modPomocneFunkcije
 Imports DevExpress.XtraPrinting
 Imports DevExpress.XtraPrinting.Links
 Imports System.Drawing.Printing
-Imports BelneRio.modMain
-Namespace Global.BelneRio
+Imports LineWin.modMain
 Public Class GKZatvaranjeDobVirmani
     Friend myNaDan As DateTime
     Friend myisPoDok As Boolean
@@ -262,4 +261,3 @@ Public Class GKZatvaranjeDobVirmani
 
     End Sub
 End Class
-End Namespace

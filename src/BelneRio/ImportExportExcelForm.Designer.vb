@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class ImportExportExcelForm
     Inherits DevExpress.XtraEditors.XtraForm
@@ -110,4 +109,3 @@ Partial Class ImportExportExcelForm
     Friend WithEvents lbldatoteka As DevExpress.XtraEditors.LabelControl
     Friend WithEvents OpenFD As System.Windows.Forms.OpenFileDialog
 End Class
-End Namespace

@@ -1,9 +1,8 @@
 Imports LineWin
 Imports DevExpress.Spreadsheet
-Imports BelneRio.SolreRel
+Imports LineWin.SolreRel
 
 
-Namespace Global.BelneRio
 ''' <summary>
 ''' The caller sets these fields before showing the form. myPosiljalac picks which report Browse
 ''' fills: "RAD1", "RAD1-2", "RAD1-3" or "RAD1G". RAD1G uses myGodina, and the other three use myID
@@ -835,4 +834,3 @@ Public Class ImportExportExcelForm
     End Function
 
 End Class
-End Namespace

@@ -1,10 +1,9 @@
 Imports LineWin
-Imports BelneRio.ModPomocneFunkcije
+Imports LineWin.ModPomocneFunkcije
 Imports System.Data.SqlClient
-Imports BelneRio.ModConstants
+Imports LineWin.ModConstants
 Imports DevExpress.XtraGrid.Views.Base
 
-Namespace Global.BelneRio
 Partial Public Class InventuraForm
     Inherits DevExpress.XtraEditors.XtraForm
 
@@ -608,4 +607,3 @@ Partial Public Class InventuraForm
 
 End Class
 
-End Namespace

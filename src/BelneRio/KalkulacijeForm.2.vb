@@ -12,7 +12,6 @@ Imports System.Data.SqlClient
 Imports DevExpress.XtraSpreadsheet
 Imports DevExpress.XtraGrid.Views.BandedGrid
 
-Namespace Global.BelneRio
 Partial Public Class KalkulacijeForm
     Inherits DevExpress.XtraEditors.XtraForm
 
@@ -552,4 +551,3 @@ Partial Public Class KalkulacijeForm
     End Sub
 
 End Class
-End Namespace

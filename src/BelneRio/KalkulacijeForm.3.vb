@@ -2,32 +2,11 @@ Imports LineWin
 Imports DevExpress.XtraGrid
 Imports DevExpress.XtraEditors.DXErrorProvider
 
-Namespace Global.BelneRio
 Partial Public Class KalkulacijeForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private vrstaDokumenta As VrsteDokumenata
-    Private VrstaSkladista As VrsteSkladista
-    Private myFazRowIndex As Integer
-    Private trenutnoPravo As Short
-    Private _Konto As Short
 
-    Private zagid As Integer
 
-    Friend WithEvents GCZag As DevExpress.XtraGrid.GridControl
-    Friend WithEvents GVZag As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents colRMZ_ID As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colRMZ_SKLADISTE As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colRMZ_DOK As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colRMZ_DATDOK As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colRMZ_PARTNER As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colRMZ_DOKPRATECI As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents GVSta As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents colRMS_SIFRA As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents btnPrint As DevExpress.XtraEditors.DropDownButton
-    Friend WithEvents colRMZ_DATDOKPRATECI As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colRMZ_PRIMALAC As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colRMZ_TKM As DevExpress.XtraGrid.Columns.GridColumn
 
 #Region "Bind Dokumentacije"
 
@@ -411,4 +390,3 @@ Partial Public Class KalkulacijeForm
 #End Region
 
 End Class
-End Namespace

@@ -9,47 +9,10 @@ Imports DevExpress.Skins
 Imports System.IO
 Imports DevExpress.XtraGrid.Views.Grid
 
-Namespace Global.BelneRio
 Partial Public Class KalkulacijeForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private isLoading As Boolean
-    Private putDoXMLZag As String
-    Private putDoXMLSta As String
-    Private putDoLayoutStavki As String
-    Private bMijenjaoLayoutStavki As Boolean
-    Private cKonto As classKonta
-    Private myOldSifra As String
-    Private bMozeClickKurs_i_Zavisni As Boolean
-    Private trenutniDelegatKonta As String
-    Private trenutnidelegatPartner As String
-    Private partnerKnjigaKIF As Short
-    Private partnerKnjigaKUF As Short
-    Private partnerPorukaUpozorenja As String
-    Private partnerTipPartnera As String
 
-    Friend WithEvents SCC As DevExpress.XtraEditors.SplitContainerControl
-    Friend WithEvents colPARTNERNAZIV As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents GCSta As DevExpress.XtraGrid.GridControl
-    Friend WithEvents colRMS_ULAZNV As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents btnKnjizi As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents txtNapomena As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents deDatumFaktura As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents lbnObrJed As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents txtObrJed As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents deDPO As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents txtDpoDani As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents lbnKontoPar As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents txtKontoPar As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents lbnDobavljac As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents txtDobavljac As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents GCSta2 As DevExpress.XtraGrid.GridControl
-    Friend WithEvents lbnKontoUlazniPDV As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents txtKontoUlazniPDV As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents rgVrstaUnosa As DevExpress.XtraEditors.RadioGroup
-    Friend WithEvents colRMZ_POS_IZNOSSABODOVA As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents lbnKUF As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LayoutControlStavki As DevExpress.XtraLayout.LayoutControl
 
     Private Sub Knjizi()
         If gOnlineOffLine = 0 Then
@@ -613,4 +576,3 @@ Partial Public Class KalkulacijeForm
 
 
 End Class
-End Namespace

@@ -1,22 +1,8 @@
 Imports LineWin
-Namespace Global.BelneRio
 Partial Public Class KalkulacijeForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private clZag As classRMZag
-    Private cPartner As classPartneri
-    Private dtTenderi As DataTable
-    Private stavkeTenderaThread As Threading.Thread
 
-    Friend WithEvents colRMZ_VALUTA As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents lblFakturaDobav As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents lblNetoFaktVrijednost As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents lblNetoFaktVrijednostEUR As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents cePDVNE As DevExpress.XtraEditors.CalcEdit
-    Friend WithEvents lblPDVNE As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents cePDVDA As DevExpress.XtraEditors.CalcEdit
-    Friend WithEvents lblPDVDA As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents chkNefakturisanaRoba As DevExpress.XtraEditors.CheckEdit
 
     Private Function KonverzijaZemljePorijekla(Ulaz As String) As String
 
@@ -610,4 +596,3 @@ Partial Public Class KalkulacijeForm
 #End Region
 
 End Class
-End Namespace

@@ -40,7 +40,6 @@ Imports DevExpress.XtraTreeList
 Imports DevExpress.XtraEditors.Filtering
 Imports DevExpress.XtraEditors.Filtering.Templates
 
-Namespace Global.BelneRio
 Partial Public Class KalkulacijeForm
     Inherits DevExpress.XtraEditors.XtraForm
 
@@ -699,4 +698,3 @@ Partial Public Class KalkulacijeForm
 
 End Class
 
-End Namespace

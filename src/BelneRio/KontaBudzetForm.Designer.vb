@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 Partial Class KontaBudzetForm
     Inherits DevExpress.XtraEditors.XtraForm
 
@@ -1894,4 +1893,3 @@ Partial Class KontaBudzetForm
 
     End Sub
 End Class
-End Namespace

@@ -1,16 +1,10 @@
 Imports LineWin
 Imports Microsoft.Win32
-Imports BelneRio.modConstants
+Imports LineWin.modConstants
 
-Namespace Global.BelneRio
 Partial Public Class MainForm
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
-    ''' <summary>
-    ''' Declared WithEvents so that the Handles clause on btnToDo_ItemClick can attach to the
-    ''' button's ItemClick event.
-    ''' </summary>
-    Friend WithEvents btnToDo As DevExpress.XtraBars.BarButtonItem
 
 #Region "Events"
 
@@ -827,4 +821,3 @@ Partial Public Class MainForm
 #End Region
 
 End Class
-End Namespace

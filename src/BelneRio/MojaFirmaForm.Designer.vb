@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 Partial Class MojaFirmaForm
     Inherits DevExpress.XtraEditors.XtraForm
 
@@ -2105,4 +2104,3 @@ Partial Class MojaFirmaForm
     End Sub
 
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class NaciniPlacanjaForm
     Inherits DevExpress.XtraEditors.XtraForm
@@ -665,4 +664,3 @@ Partial Class NaciniPlacanjaForm
     Friend WithEvents colNP_MINIZNOS As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents btnPostavkeZing As DevExpress.XtraEditors.SimpleButton
 End Class
-End Namespace

@@ -8,7 +8,6 @@ Imports DevExpress.XtraGrid.Views.Grid
 Imports DevExpress.XtraPrinting
 Imports DevExpress.XtraEditors.Controls
 
-Namespace Global.BelneRio
 Public Class NaciniPlacanjaForm
     Private isLockedWindow As Boolean
     Private isNew As Boolean
@@ -589,4 +588,3 @@ Public Class NaciniPlacanjaForm
     End Sub
 
 End Class
-End Namespace

@@ -1,47 +1,40 @@
 Imports LineWin
-Imports BelneRio.CloudRM
+Imports LineWin.CloudRM
 Imports DevExpress.Data
 Imports DevExpress.XtraGrid.Views.Grid
 Imports DevExpress.XtraGrid.Columns
 Imports DevExpress.XtraPrinting
 Imports DevExpress.XtraReports.UI
 
-Namespace Global.BelneRio
 Partial Public Class NarudzbeDobavForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents GCZag As DevExpress.XtraGrid.GridControl
-    Friend WithEvents colPARTNERNAZIV As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colRMZ_REAL_UGOVORID As DevExpress.XtraGrid.Columns.GridColumn
 
-    Friend _vrstaDokumenta As VrsteDokumenata
-    Friend _vrstaSkladista As VrsteSkladista
-    Private clZag As classRMZag
 
     Private Sub _excelExportNovi()
         Dim xZagID As Integer = GVZag.GetFocusedRowCellValue(colRMZ_ID)
         If xZagID >= 0 Then
             Dim mService As New CloudRM.CloudRMClient
-            mService.ClientCredentials.UserName.UserName = BelneRio.gAutoLoginKorisnik
-            mService.ClientCredentials.UserName.Password = BelneRio.gAutoLoginPassword
-            mService.Endpoint.Address = New System.ServiceModel.EndpointAddress(BelneRio.Get_BL_Service_URI("CloudRM"))
+            mService.ClientCredentials.UserName.UserName = LineWin.gAutoLoginKorisnik
+            mService.ClientCredentials.UserName.Password = LineWin.gAutoLoginPassword
+            mService.Endpoint.Address = New System.ServiceModel.EndpointAddress(LineWin.Get_BL_Service_URI("CloudRM"))
 
             Dim inDT As New DataTable("EXCEL")
             Dim xErr As String = ""
 
             Try
-                inDT = mService.Narudzba_Excel(BelneRio.gFirmaGUID, xZagID, xErr).Tables(0)
+                inDT = mService.Narudzba_Excel(LineWin.gFirmaGUID, xZagID, xErr).Tables(0)
                 mService.Close()
 
                 ' A non-empty xErr means the service reported a failure; the export form is then
                 ' not opened.
                 If xErr <> "" Then
-                    BelneRio.WarningMessage(xErr)
+                    LineWin.WarningMessage(xErr)
                     Exit Sub
                 End If
 
             Catch ex As Exception
-                BelneRio.GlobalServiceMessage("NarudzbeDobavForm_" & System.Reflection.MethodBase.GetCurrentMethod.Name, ex.ToString)
+                LineWin.GlobalServiceMessage("NarudzbeDobavForm_" & System.Reflection.MethodBase.GetCurrentMethod.Name, ex.ToString)
                 Exit Sub
             End Try
 
@@ -446,4 +439,3 @@ Partial Public Class NarudzbeDobavForm
     End Sub
 
 End Class
-End Namespace

@@ -21,7 +21,6 @@ Imports DevExpress.XtraPrinting
 
 #End Region
 
-Namespace Global.BelneRio
 ''' <summary>
 ''' Defines the <see cref="NarudzbeDobavForm" />
 ''' </summary>
@@ -404,4 +403,3 @@ Partial Public Class NarudzbeDobavForm
 
 End Class
 
-End Namespace

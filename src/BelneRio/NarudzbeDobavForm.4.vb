@@ -5,15 +5,14 @@ Imports DevExpress.XtraEditors
 Imports DevExpress.XtraGrid
 Imports DevExpress.XtraGrid.Views.Base
 Imports DevExpress.XtraGrid.Views.Grid
-Imports BelneRio.modMain
-Imports BelneRio.modConstants
-Imports BelneRio.modPomocneFunkcije
-Imports BelneRio.classArtikal
-Imports BelneRio.classCjenovnik
-Imports BelneRio.classPartneri
-Imports BelneRio.classGKDnevni
+Imports LineWin.modMain
+Imports LineWin.modConstants
+Imports LineWin.modPomocneFunkcije
+Imports LineWin.classArtikal
+Imports LineWin.classCjenovnik
+Imports LineWin.classPartneri
+Imports LineWin.classGKDnevni
 
-Namespace Global.BelneRio
 Partial Public Class NarudzbeDobavForm
     Inherits DevExpress.XtraEditors.XtraForm
 
@@ -23,15 +22,7 @@ Partial Public Class NarudzbeDobavForm
     Public Delegate Sub ToDoDelegat()
 #End Region
 
-    Private isLoading As Boolean
-    Private myPRIKAZ As Short
 
-    Friend WithEvents cboGodina As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents colRMZ_DOK As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colRMS_SIFRA As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colRMZ_VALUTA As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents txtSifra As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents colMaxKolStavke As DevExpress.XtraGrid.Columns.GridColumn
 
     Private Sub cboGodina_EditValueChanged(sender As Object, e As EventArgs) Handles cboGodina.EditValueChanged
         ' The isLoading flag keeps repopulating the grids from re-entering this handler.
@@ -91,7 +82,7 @@ Partial Public Class NarudzbeDobavForm
         Dim colCijenaPostoji, colNapomenaPostoji As Boolean
         Dim myDS As DataSet
         Dim myResult As String
-        Dim wbsResult As BelneRio.CloudRMServisi2.CloudRMServisi2Client
+        Dim wbsResult As LineWin.CloudRMServisi2.CloudRMServisi2Client
 
         colCijenaPostoji = False
         colNapomenaPostoji = False
@@ -239,7 +230,7 @@ Partial Public Class NarudzbeDobavForm
                 myDS.Tables.Add(DT)
 
                 myResult = ""
-                wbsResult = New BelneRio.CloudRMServisi2.CloudRMServisi2Client()
+                wbsResult = New LineWin.CloudRMServisi2.CloudRMServisi2Client()
                 wbsResult.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
                 wbsResult.ClientCredentials.UserName.Password = gAutoLoginPassword
                 wbsResult.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRMServisi2"))
@@ -477,4 +468,3 @@ Partial Public Class NarudzbeDobavForm
 End Class
 
 
-End Namespace

@@ -12,33 +12,12 @@ Imports DevExpress.XtraGrid.Views.Grid.ViewInfo
 Imports System.ServiceModel.Description
 Imports System.Data.SqlClient
 Imports System.Data.OleDb
-Imports BelneRio.CloudRM
+Imports LineWin.CloudRM
 
-Namespace Global.BelneRio
 Partial Public Class NarudzbeDobavForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private isNew As Boolean
-    Private myFasRowIndex As Integer
-    Private dtSta As DataTable
-    Private _Konto As Short
-    Private staid As Integer
-    Private clSta As classRMSta
-    Private unosKaoPrimka As Boolean
 
-    Friend WithEvents GVZag As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents colRMZ_ID As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colRMZ_SKLADISTE As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colRMZ_DATDOK As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colRMZ_PARTNER As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents GCSta As DevExpress.XtraGrid.GridControl
-    Friend WithEvents GVSta As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents colRMS_ID As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents txtDodatniOpis As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents ceCijenaValuta As DevExpress.XtraEditors.CalcEdit
-    Friend WithEvents ceKolicina As DevExpress.XtraEditors.CalcEdit
-    Friend WithEvents btnUnosKaoPrimka As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents lblPrebaciUnos As DevExpress.XtraEditors.LabelControl
 
     Private Sub GVSta_CustomDrawRowIndicator(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowIndicatorCustomDrawEventArgs) Handles GVSta.CustomDrawRowIndicator
         ' Integer.MinValue is the grid's invalid row handle. The default indicator is painted
@@ -587,4 +566,3 @@ Partial Public Class NarudzbeDobavForm
     End Sub
 
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 Partial Class NivelacijaForm
     Inherits DevExpress.XtraEditors.XtraForm
 
@@ -1911,4 +1910,3 @@ Partial Class NivelacijaForm
 
     End Sub
 End Class
-End Namespace

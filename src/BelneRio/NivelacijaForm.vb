@@ -13,9 +13,8 @@ Imports DevExpress.XtraEditors.Controls
 Imports DevExpress.XtraEditors.Repository
 Imports System.Reflection
 Imports DevExpress.XtraEditors
-Imports BelneRio.inis
+Imports LineWin.inis
 
-Namespace Global.BelneRio
 Partial Public Class NivelacijaForm
     Inherits DevExpress.XtraEditors.XtraForm
 
@@ -514,4 +513,3 @@ Partial Public Class NivelacijaForm
     End Sub
 
 End Class
-End Namespace

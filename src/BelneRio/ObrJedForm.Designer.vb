@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class ObrJedForm
     Inherits DevExpress.XtraEditors.XtraForm
@@ -672,4 +671,3 @@ Partial Class ObrJedForm
     Friend WithEvents btnDodajPartnerima As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents colOJ_PLUKASE As DevExpress.XtraGrid.Columns.GridColumn
 End Class
-End Namespace

@@ -8,10 +8,9 @@ Imports DevExpress.XtraGrid.Columns
 Imports System.ComponentModel
 Imports System.ServiceModel
 Imports System.Threading
-Imports BelneRio.classUserSettings
+Imports LineWin.classUserSettings
 Imports DevExpress.XtraEditors
 
-Namespace Global.BelneRio
 Public Class ObrJedForm
     Inherits DevExpress.XtraEditors.XtraForm
 
@@ -857,4 +856,3 @@ Public Class ObrJedForm
     End Sub
 
 End Class
-End Namespace

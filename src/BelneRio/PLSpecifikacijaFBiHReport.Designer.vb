@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 Partial Class PLSpecifikacijaFBiHReport
     Inherits DevExpress.XtraReports.UI.XtraReport
 
@@ -633,4 +632,3 @@ Partial Class PLSpecifikacijaFBiHReport
     End Sub
 
 End Class
-End Namespace

@@ -5,29 +5,10 @@ Imports DevExpress.XtraEditors
 Imports DevExpress.XtraEditors.Controls
 Imports DevExpress.XtraGrid.Views.Grid
 
-Namespace Global.BelneRio
 Partial Public Class POSForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Dim prniBrojKaraktera As Integer
-    Dim prniBrojLinijaDoCut As Integer
-    Dim prniSekvencaRezacaDOS As String
-    Dim prniSekvencaLadiceDOS As String
-    Dim myKupac As modConstants.KupacPrimalacStrukturaPOS
-    Dim drProdavnica As DataRow
-    Dim bFiskalizacijaOK As Boolean
-    ''' <summary>
-    ''' Each method below creates its protocol helper at the start and disposes it at the end, so no
-    ''' instance carries over between calls.
-    ''' </summary>
-    Dim cNSC As classNSCtxt
-    Dim cPELDETIX As classPeldetixXML
-    Dim cERP As classERPTXT
-    Dim cHCP As classHCPxml
-    Dim cTring As classTringXML
-    Dim cCONFIG As classConfig
 
-    Friend WithEvents GCC As DevExpress.XtraGrid.GridControl
 
 #Region "DOS.TXT"
 
@@ -740,4 +721,3 @@ Partial Public Class POSForm
 
 #End Region
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 Partial Class PartneriForm
     Inherits DevExpress.XtraEditors.XtraForm
 
@@ -884,4 +883,3 @@ Partial Class PartneriForm
         Me.txtNapomena.Location = New System.Drawing.Point(156, 338)
     End Sub
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 Partial Public Class PlateDataSet
     Inherits Global.System.Data.DataSet
     
@@ -337,23 +336,14 @@ Partial Public Class PlateDataSet
     Partial Public Class DTObrazacPP812DataTable
         Inherits Global.System.Data.TypedTableBase(Of DTObrazacPP812Row)
         
-        Private columnRBR As Global.System.Data.DataColumn
         
-        Private columnJMBG As Global.System.Data.DataColumn
         
-        Private columnIME As Global.System.Data.DataColumn
         
-        Private columnDATUM As Global.System.Data.DataColumn
         
-        Private columnUGOVOR As Global.System.Data.DataColumn
         
-        Private columnNETO As Global.System.Data.DataColumn
         
-        Private columnDOPRINOSI As Global.System.Data.DataColumn
         
-        Private columnBRUTO As Global.System.Data.DataColumn
         
-        Private columnGRUPA As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
@@ -485,4 +475,3 @@ Partial Public Class PlateDataSet
     End Class
     
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class PomocniDokumentiRasporedPRI
     Inherits DevExpress.XtraEditors.XtraForm
@@ -426,4 +425,3 @@ Partial Class PomocniDokumentiRasporedPRI
     Friend WithEvents lblSkladiste As DevExpress.XtraEditors.LabelControl
     Friend WithEvents colART_POS_PLUKASE As DevExpress.XtraGrid.Columns.GridColumn
 End Class
-End Namespace

@@ -2,7 +2,6 @@ Imports LineWin
 Imports DevExpress.XtraGrid.Views.Base
 Imports DevExpress.XtraEditors.Controls
 
-Namespace Global.BelneRio
 Public Class PomocniDokumentiRasporedPRI
 
     Private dtStanja As DataTable
@@ -412,4 +411,3 @@ Public Class PomocniDokumentiRasporedPRI
     End Sub
 
 End Class
-End Namespace

@@ -3,10 +3,9 @@ Imports DevExpress.XtraEditors
 Imports DevExpress.XtraGrid
 Imports DevExpress.XtraGrid.Views
 Imports DevExpress.XtraGrid.Views.Grid
-Imports BelneRio.modConstants
+Imports LineWin.modConstants
 
 
-Namespace Global.BelneRio
 Partial Public Class PosjeteSingleWin
     Inherits DevExpress.XtraEditors.XtraForm
 
@@ -643,4 +642,3 @@ Partial Public Class PosjeteSingleWin
 #End Region
 
 End Class
-End Namespace

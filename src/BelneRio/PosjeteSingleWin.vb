@@ -1,67 +1,10 @@
 Imports LineWin
 Imports DevExpress.XtraEditors
 
-Namespace Global.BelneRio
 Partial Public Class PosjeteSingleWin
     Inherits DevExpress.XtraEditors.XtraForm
 
-    ''' <summary>
-    ''' Parent stay ID taken from POSS_OTACID, or 0 when that is null. A row with POSS_STATUS 1
-    ''' makes the stay its own parent, so this becomes MyID.
-    ''' </summary>
-    Private myOtacID As Integer
-    ''' <summary>
-    ''' ID of the stay this form loads. LoadFields sends it to the service, and RefreshExtra uses it
-    ''' too.
-    ''' </summary>
-    Friend MyID As Integer
 
-    Friend WithEvents seBroj As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents GCRez As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents deDatum As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents deDoRez As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents deOdRez As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents ceConfirmation As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents txtNapomenaRez As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents seKol As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents cboTip As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents cboKat As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents gboUsluga As DevExpress.XtraEditors.GridLookUpEdit
-    Friend WithEvents ceCijenaPopust As DevExpress.XtraEditors.CalcEdit
-    Friend WithEvents cePopustPos As DevExpress.XtraEditors.CalcEdit
-    Friend WithEvents ceCijena As DevExpress.XtraEditors.CalcEdit
-    Friend WithEvents cboPocinjeSa As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents gboGost As DevExpress.XtraEditors.GridLookUpEdit
-    Friend WithEvents deDoBor As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents deOdBor As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents cboStatus As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents txtBrojDokumenta As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents cboVrstaDokumenta As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents ceCheckOut As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents cePomocniKrevet As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents gboSoba As DevExpress.XtraEditors.GridLookUpEdit
-    Friend WithEvents gboFirma As DevExpress.XtraEditors.GridLookUpEdit
-    Friend WithEvents txtRefNo As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents txtInfo As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents txtExtraUsluge As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents teDoRez As DevExpress.XtraEditors.TimeEdit
-    Friend WithEvents teOdRez As DevExpress.XtraEditors.TimeEdit
-    Friend WithEvents teDatum As DevExpress.XtraEditors.TimeEdit
-    Friend WithEvents teDoBor As DevExpress.XtraEditors.TimeEdit
-    Friend WithEvents teOdBor As DevExpress.XtraEditors.TimeEdit
-    Friend WithEvents gboAgencija As DevExpress.XtraEditors.GridLookUpEdit
-    Friend WithEvents cboDugujePotrazuje As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents ceCheckIn As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents ceCanceled As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents txtAdresa As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents txtOsobaIme As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents cboDrzava As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents gboDogadjaj As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents seDjete As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents cboSpol As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents deDatumDokumenta As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents txtMjestoRod As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents deDatRod As DevExpress.XtraEditors.DateEdit
 
     ''' <summary>
     ''' Fills the form from the stay rows returned for MyID. Every row overwrites the same editors,
@@ -361,4 +304,3 @@ Partial Public Class PosjeteSingleWin
 
 
 End Class
-End Namespace

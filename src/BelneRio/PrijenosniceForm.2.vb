@@ -5,54 +5,14 @@ Imports DevExpress.XtraGrid.Views.Base
 Imports DevExpress.XtraReports.UI
 
 
-Namespace Global.BelneRio
 Partial Public Class PrijenosniceForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend _vrstaDokumenta As VrsteDokumenata
-    Friend _vrstaSkladista As VrsteSkladista
 
 
 #Region "FIELDS"
-    Private zagid As Integer
-    Private otacZagID As Integer
-    Private MySobaID As Guid
 #End Region
 
-    Friend WithEvents colRMZ_ID As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colRMZ_SKLADISTE As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colRMZ_PodVD As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents btnPrint As DevExpress.XtraEditors.DropDownButton
-    Friend WithEvents colRMZ_SKLADISTE2 As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents txtSifra As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents lblKolicina As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents ceKolicina As DevExpress.XtraEditors.CalcEdit
-    Friend WithEvents txtMPV2 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents txtPorV2 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents txtVPV2 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents txtMV2 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents txtMPC2 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents txtVPC2 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents txtNV2 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents txtNC2 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents txtMPV1 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents txtPorV1 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents txtVPV1 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents txtMV1 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents txtMPC1 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents txtVPC1 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents txtNV1 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents txtNC1 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents txtPorezPos As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents GVZag As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents GCSta As DevExpress.XtraGrid.GridControl
-    Friend WithEvents GVSta As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents txtSoba As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents colRMZ_OTAC_ID As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents chkKolicina As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents txtZavisniV2 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents txtFV2 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents txtFC2 As DevExpress.XtraEditors.TextEdit
 
 #Region "Preracunaj"
 
@@ -324,4 +284,3 @@ Partial Public Class PrijenosniceForm
 
 
 End Class
-End Namespace

@@ -8,9 +8,8 @@ Imports DevExpress.XtraGrid.Localization
 Imports DevExpress.XtraGrid.Views.Base
 Imports DevExpress.XtraGrid.Views.Grid
 Imports DevExpress.XtraGrid.Views.Grid.ViewInfo
-Imports BelneRio.ModConstants
-Imports BelneRio.modPomocneFunkcije
-Namespace Global.BelneRio
+Imports LineWin.ModConstants
+Imports LineWin.modPomocneFunkcije
 Partial Public Class PrijenosniceForm
     Inherits DevExpress.XtraEditors.XtraForm
 
@@ -521,4 +520,3 @@ Partial Public Class PrijenosniceForm
 #End Region
 
 End Class
-End Namespace

@@ -2,84 +2,47 @@ Option Strict Off
 Option Explicit On
 
 Imports LineWin
-Namespace Global.BelneRio
 Partial Public Class RMIzvjestaji
     Inherits Global.System.Data.DataSet
     
     Partial Public Class RazduzniListDataTable
         Inherits Global.System.Data.TypedTableBase(Of RazduzniListRow)
         
-        Private columnC_NAZIVTARIFE As Global.System.Data.DataColumn
         
-        Private columnC_TARIFA As Global.System.Data.DataColumn
         
-        Private columnC_NAIMENOVANJE As Global.System.Data.DataColumn
         
-        Private columnR_EX As Global.System.Data.DataColumn
         
-        Private columnD_JM As Global.System.Data.DataColumn
         
-        Private columnD_ULAZ As Global.System.Data.DataColumn
         
-        Private columnD_CIJENA As Global.System.Data.DataColumn
         
-        Private columnD_IZLAZ As Global.System.Data.DataColumn
         
-        Private columnR_NAZIV As Global.System.Data.DataColumn
         
-        Private columnD_VRIJEDNOST As Global.System.Data.DataColumn
         
-        Private columnK_RMZ_DOK As Global.System.Data.DataColumn
         
-        Private columnK_RMZ_DATDOK As Global.System.Data.DataColumn
         
-        Private columnK_RMZ_PRIMALAC As Global.System.Data.DataColumn
         
-        Private columnK_RMZ_DOKPRATECI As Global.System.Data.DataColumn
         
-        Private columnK_RMZ_DATDOKPRATECI As Global.System.Data.DataColumn
         
-        Private columnF_RMZ_PARTNER As Global.System.Data.DataColumn
         
-        Private columnUG_BROJUGOVORA As Global.System.Data.DataColumn
         
-        Private columnUG_DATUMUGOVORA As Global.System.Data.DataColumn
         
-        Private columnUG_NAPOMENA As Global.System.Data.DataColumn
         
-        Private columnUG_NASLOV As Global.System.Data.DataColumn
         
-        Private columnUG_TOTALVRIJEDNOST As Global.System.Data.DataColumn
         
-        Private columnR_EXGRUPA As Global.System.Data.DataColumn
         
-        Private columnC_NAIMENOVANJEINT As Global.System.Data.DataColumn
         
-        Private columnUG_ZAVRSETKA As Global.System.Data.DataColumn
         
-        Private columnP_SAMOUCD As Global.System.Data.DataColumn
         
-        Private columnP_SAMORBR As Global.System.Data.DataColumn
         
-        Private columnP_SAMOKOL As Global.System.Data.DataColumn
         
-        Private columnP_SAMOUCD2 As Global.System.Data.DataColumn
         
-        Private columnP_SAMORBR2 As Global.System.Data.DataColumn
         
-        Private columnP_SAMOKOL2 As Global.System.Data.DataColumn
         
-        Private columnP_SAMOUCD3 As Global.System.Data.DataColumn
         
-        Private columnP_SAMORBR3 As Global.System.Data.DataColumn
         
-        Private columnP_SAMOKOL3 As Global.System.Data.DataColumn
         
-        Private columnP_SAMOUCD4 As Global.System.Data.DataColumn
         
-        Private columnP_SAMORBR4 As Global.System.Data.DataColumn
         
-        Private columnP_SAMOKOL4 As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
@@ -554,4 +517,3 @@ Partial Public Class RMIzvjestaji
     End Class
     
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class RMKontrolaCijenaForm
     Inherits DevExpress.XtraEditors.XtraForm
@@ -532,4 +531,3 @@ Partial Class RMKontrolaCijenaForm
     Friend WithEvents colRMS_FC As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents colMarzaPosto As DevExpress.XtraGrid.Columns.GridColumn
 End Class
-End Namespace

@@ -6,7 +6,6 @@ Imports DevExpress.XtraGrid.Views.Grid
 Imports DevExpress.XtraEditors.Controls
 Imports DevExpress.XtraPrinting
 
-Namespace Global.BelneRio
 ''' <summary>
 ''' Price check for one document, chosen by zagID. The document type passed to New decides between
 ''' invoice mode and calculation mode, and that choice affects columns, captions, filters, cell
@@ -554,4 +553,3 @@ Public Class RMKontrolaCijenaForm
         End If
     End Sub
 End Class
-End Namespace

@@ -2,7 +2,6 @@ Imports LineWin
 Imports DevExpress.XtraReports.UI
 Imports DevExpress.XtraPrinting
 Imports DevExpress.XtraPrinting.BarCode
-Namespace Global.BelneRio
 ''' <summary>
 ''' Prints one label per row of RobnoTablica. The detail band sorts by RMS_SIFRA, so copies appended
 ''' at the end of the table still print beside their original.
@@ -18,7 +17,7 @@ Public Class RMLabeleReport12x5A
         InitializeComponent()
         Dim i, poz As Integer
         Dim ds As New DataSet("Izvjestaji1")
-        Dim WS As New BelneRio.CloudRM.CloudRMClient
+        Dim WS As New LineWin.CloudRM.CloudRMClient
         Dim dsParam As DataSet
         Dim strMessage As String = String.Empty
         Dim NewRow, rr As DataRow
@@ -209,4 +208,3 @@ Public Class RMLabeleReport12x5A
     End Sub
 
 End Class
-End Namespace

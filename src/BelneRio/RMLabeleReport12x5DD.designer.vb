@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class RMLabeleReport12x5DD
     Inherits DevExpress.XtraReports.UI.XtraReport
@@ -35,7 +34,7 @@ Partial Class RMLabeleReport12x5DD
         Me.XrLabel3 = New DevExpress.XtraReports.UI.XRLabel()
         Me.TopMarginBand1 = New DevExpress.XtraReports.UI.TopMarginBand()
         Me.BottomMarginBand1 = New DevExpress.XtraReports.UI.BottomMarginBand()
-        Me.RmIzvjestaji1 = New BelneRio.RMIzvjestaji()
+        Me.RmIzvjestaji1 = New LineWin.RMIzvjestaji()
         Me.lblFirma = New DevExpress.XtraReports.UI.XRLabel()
         Me.lblAdresa = New DevExpress.XtraReports.UI.XRLabel()
         Me.lblZip = New DevExpress.XtraReports.UI.XRLabel()
@@ -368,7 +367,7 @@ Partial Class RMLabeleReport12x5DD
     Friend WithEvents TopMarginBand1 As DevExpress.XtraReports.UI.TopMarginBand
     Friend WithEvents BottomMarginBand1 As DevExpress.XtraReports.UI.BottomMarginBand
     Friend WithEvents XrLabel3 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents RmIzvjestaji1 As BelneRio.RMIzvjestaji
+    Friend WithEvents RmIzvjestaji1 As LineWin.RMIzvjestaji
     Friend WithEvents XrLabel4 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents lblTipProizvoda As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents XrLabel11 As DevExpress.XtraReports.UI.XRLabel
@@ -390,4 +389,3 @@ Partial Class RMLabeleReport12x5DD
     Friend WithEvents lblAdresa As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents lblFirma As DevExpress.XtraReports.UI.XRLabel
 End Class
-End Namespace

@@ -2,7 +2,6 @@ Imports LineWin
 Imports DevExpress.XtraPrinting
 Imports DevExpress.XtraReports.UI
 
-Namespace Global.BelneRio
 ''' <summary>
 ''' Code-behind for the label report. It builds the label rows, one row per printed label, and binds
 ''' them to RmIzvjestaji1 as "RobnoTablica".
@@ -243,4 +242,3 @@ Public Class RMLabeleReport12x5DD
 
     End Sub
 End Class
-End Namespace

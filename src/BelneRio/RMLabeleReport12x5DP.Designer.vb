@@ -2,7 +2,6 @@ Option Strict Off
 Imports LineWin
 Imports DevExpress.XtraReports.UI
 
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class RMLabeleReport12x5DP
     Inherits DevExpress.XtraReports.UI.XtraReport
@@ -56,7 +55,7 @@ Partial Class RMLabeleReport12x5DP
         Me.XrLabel6 = New DevExpress.XtraReports.UI.XRLabel()
         Me.TopMarginBand1 = New DevExpress.XtraReports.UI.TopMarginBand()
         Me.BottomMarginBand1 = New DevExpress.XtraReports.UI.BottomMarginBand()
-        Me.RmIzvjestaji1 = New BelneRio.RMIzvjestaji()
+        Me.RmIzvjestaji1 = New LineWin.RMIzvjestaji()
         CType(Me.RmIzvjestaji1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
         '
@@ -421,7 +420,7 @@ Partial Class RMLabeleReport12x5DP
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
 
     End Sub
-    Friend WithEvents RmIzvjestaji1 As BelneRio.RMIzvjestaji
+    Friend WithEvents RmIzvjestaji1 As LineWin.RMIzvjestaji
     Friend WithEvents XrLabel4 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents XrLabel5 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents lblTipProizvoda As DevExpress.XtraReports.UI.XRLabel
@@ -443,4 +442,3 @@ Partial Class RMLabeleReport12x5DP
     Friend WithEvents XrLabel23 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents lblGodProizv As DevExpress.XtraReports.UI.XRLabel
 End Class
-End Namespace

@@ -1,9 +1,8 @@
 Option Strict Off
 Imports LineWin
 Imports DevExpress.XtraReports.UI
-Imports BelneRio.CloudRMServisi
+Imports LineWin.CloudRMServisi
 
-Namespace Global.BelneRio
 ''' <summary>
 ''' Labels flow across then down, 150 units wide. The detail band sorts by RMS_SIFRA, so copies
 ''' appended at the end of the table still print beside their source row.
@@ -248,4 +247,3 @@ Public Class RMLabeleReport12x5DP
         ds.Dispose()
     End Sub
 End Class
-End Namespace

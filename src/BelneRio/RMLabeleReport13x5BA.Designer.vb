@@ -1,7 +1,6 @@
 Imports LineWin
 Imports DevExpress.XtraReports.UI
 
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class RMLabeleReport13x5BA
     Inherits DevExpress.XtraReports.UI.XtraReport
@@ -37,7 +36,7 @@ Partial Class RMLabeleReport13x5BA
         Me.fldJM = New DevExpress.XtraReports.UI.XRLabel()
         Me.TopMarginBand1 = New DevExpress.XtraReports.UI.TopMarginBand()
         Me.BottomMarginBand1 = New DevExpress.XtraReports.UI.BottomMarginBand()
-        Me.RmIzvjestaji1 = New BelneRio.RMIzvjestaji()
+        Me.RmIzvjestaji1 = New LineWin.RMIzvjestaji()
         CType(Me.RmIzvjestaji1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
         '
@@ -283,4 +282,3 @@ Partial Class RMLabeleReport13x5BA
     Friend WithEvents lblTkm As XRLabel
     Friend WithEvents lblDok As XRLabel
 End Class
-End Namespace

@@ -1,7 +1,6 @@
 Imports LineWin
 Imports DevExpress.XtraReports.UI
 
-Namespace Global.BelneRio
 Public Class RMLabeleReport13x5BA
     Public Sub New(ByVal RMZ_ID As Integer, ByVal VS As Short, ByVal Sort As String, ByVal isKolicinske As Boolean, ByVal isPaketi As Boolean, Optional ByVal DT As DataTable = Nothing, Optional ByVal Sklad As Short = 0, Optional ByVal BezCrta As Boolean = False, Optional ByVal PozivIzPomDok As Boolean = False, Optional ByVal VD As Short = 0, Optional ByVal KaoMPC As Boolean = False)
 
@@ -240,4 +239,3 @@ Public Class RMLabeleReport13x5BA
     End Sub
 
 End Class
-End Namespace

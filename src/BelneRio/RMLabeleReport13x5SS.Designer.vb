@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class RMLabeleReport13x5SS
     Inherits DevExpress.XtraReports.UI.XtraReport
@@ -33,7 +32,7 @@ Partial Class RMLabeleReport13x5SS
         Me.fldJM = New DevExpress.XtraReports.UI.XRLabel()
         Me.TopMarginBand1 = New DevExpress.XtraReports.UI.TopMarginBand()
         Me.BottomMarginBand1 = New DevExpress.XtraReports.UI.BottomMarginBand()
-        Me.RmIzvjestaji1 = New BelneRio.RMIzvjestaji()
+        Me.RmIzvjestaji1 = New LineWin.RMIzvjestaji()
         CType(Me.RmIzvjestaji1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
         '
@@ -236,11 +235,10 @@ Partial Class RMLabeleReport13x5SS
     Friend WithEvents lblNaziv As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents lblDok As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents lblSifra As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents RmIzvjestaji1 As BelneRio.RMIzvjestaji
+    Friend WithEvents RmIzvjestaji1 As LineWin.RMIzvjestaji
     Friend WithEvents fldVPC As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents lblKM As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents lblSlash As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents lblVPC As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents lblProizv As DevExpress.XtraReports.UI.XRLabel
 End Class
-End Namespace

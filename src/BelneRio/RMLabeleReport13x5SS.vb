@@ -3,7 +3,6 @@ Imports DevExpress.XtraPrinting.BarCode
 Imports DevExpress.XtraReports.UI
 Imports System.Drawing.Printing
 
-Namespace Global.BelneRio
 ''' <summary>
 ''' Label report for A4 sheets. The constructor loads the rows, adds barcodes and missing items,
 ''' makes one row per printed label, and binds the result.
@@ -262,4 +261,3 @@ Public Class RMLabeleReport13x5SS
 
 
 End Class
-End Namespace

@@ -3,7 +3,6 @@ Imports System.Data
 Imports System.Linq
 Imports DevExpress.XtraReports.UI
 Imports DevExpress.XtraEditors
-Namespace Global.BelneRio
 Public Class RMLabeleReport2x2C2
 
     Public Sub New(ByVal RMZ_ID As Integer, ByVal VS As Short, ByVal Sort As String, ByVal isKolicinske As Boolean, ByVal isPaketi As Boolean, _
@@ -15,8 +14,8 @@ Public Class RMLabeleReport2x2C2
         Dim ds As DataSet
         ds = New DataSet("Izvjestaji1")
 
-        Dim service As BelneRio.CloudRM.CloudRMClient
-        service = New BelneRio.CloudRM.CloudRMClient
+        Dim service As LineWin.CloudRM.CloudRMClient
+        service = New LineWin.CloudRM.CloudRMClient
 
         Dim ReturnMessage As String
         ReturnMessage = String.Empty
@@ -235,4 +234,3 @@ Public Class RMLabeleReport2x2C2
     End Sub
 
 End Class
-End Namespace

@@ -2,7 +2,6 @@ Imports LineWin
 Imports System.ServiceModel
 Imports DevExpress.XtraPrinting
 
-Namespace Global.BelneRio
 Public Class RMLabeleReport2x4V
     Public Sub New(RMZ_ID As Integer, VS As Short, Sort As String, isKolicinske As Boolean, isPaketi As Boolean, Optional DT As DataTable = Nothing, Optional Sklad As Short = 0, Optional bezCrta As Boolean = False, Optional PozivIzPomDok As Boolean = False, Optional Popust As Decimal = 0, Optional VD As Short = 0, Optional KaoMPC As Boolean = False)
 
@@ -201,4 +200,3 @@ Public Class RMLabeleReport2x4V
     End Sub
 
 End Class
-End Namespace

@@ -4,13 +4,12 @@ Imports System.Data
 Imports System.Data.SqlClient
 Imports System.Math
 Imports DevExpress.Data.Filtering
-Imports BelneRio.CloudRM
+Imports LineWin.CloudRM
 Imports DevExpress.XtraPrinting
 Imports System.ServiceModel
 Imports System.Drawing.Drawing2D
 Imports System.Drawing.Printing
 
-Namespace Global.BelneRio
 ''' <summary>
 ''' Label sheet on A4 in tenths of a millimetre. Three columns of 650 plus two gaps of 10 make 1970,
 ''' which is 2100 minus the two margins of 65.
@@ -283,4 +282,3 @@ Public Class RMLabeleReport3x7I
 
     End Sub
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class RMLabeleReport3x8BH
     Inherits DevExpress.XtraReports.UI.XtraReport
@@ -41,7 +40,7 @@ Private Sub InitializeComponent()
         Me.lblKM = New DevExpress.XtraReports.UI.XRLabel()
         Me.TopMarginBand1 = New DevExpress.XtraReports.UI.TopMarginBand()
         Me.BottomMarginBand1 = New DevExpress.XtraReports.UI.BottomMarginBand()
-        Me.RmIzvjestaji1 = New BelneRio.RMIzvjestaji()
+        Me.RmIzvjestaji1 = New LineWin.RMIzvjestaji()
         CType(Me.RmIzvjestaji1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
         '
@@ -376,7 +375,7 @@ Private Sub InitializeComponent()
     Friend WithEvents lblKM As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents XrLabel3 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents XrLabel1 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents RmIzvjestaji1 As BelneRio.RMIzvjestaji
+    Friend WithEvents RmIzvjestaji1 As LineWin.RMIzvjestaji
     Friend WithEvents XrLabel8 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents XrLabel7 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents XrLabel5 As DevExpress.XtraReports.UI.XRLabel
@@ -392,4 +391,3 @@ Private Sub InitializeComponent()
     Friend WithEvents XrLabel9 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents lblMojaFirma3 As DevExpress.XtraReports.UI.XRLabel
 End Class
-End Namespace

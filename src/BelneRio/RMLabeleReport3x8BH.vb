@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 Public Class RMLabeleReport3x8BH
 
     Public Sub New(ByVal RMZ_ID As Integer, ByVal VS As Byte, ByVal Sort As String, isKolicinske As Boolean, ByVal isPaketi As Boolean, Optional ByVal DT As DataTable = Nothing, Optional ByVal Sklad As Short = 0, Optional BezCrta As Boolean = False, Optional PozivIzPomDok As Boolean = False, Optional VD As Int16 = 0, Optional KaoMPC As Boolean = False)
@@ -247,4 +246,3 @@ Public Class RMLabeleReport3x8BH
     End Sub
 
 End Class
-End Namespace

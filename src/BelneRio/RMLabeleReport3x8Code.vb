@@ -1,9 +1,8 @@
 Imports LineWin
 Imports System.ServiceModel
-Imports BelneRio.CloudRM
+Imports LineWin.CloudRM
 Imports DevExpress.XtraPrinting.BarCode
 
-Namespace Global.BelneRio
 Public Class RMLabeleReport3x8Code
     ''' <param name="isKolicinske">Fizički ispisati onoliko kolicinskih naljepnica koliko ima artikala</param>
     ''' <param name="KaoMPC">Tretira sva obilježja kao da se radi o MPC naljepnicama</param>
@@ -267,4 +266,3 @@ Public Class RMLabeleReport3x8Code
 
 
 End Class
-End Namespace

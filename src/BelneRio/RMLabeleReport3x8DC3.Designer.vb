@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class RMLabeleReport3x8DC3
     Inherits DevExpress.XtraReports.UI.XtraReport
@@ -52,7 +51,7 @@ Partial Class RMLabeleReport3x8DC3
         Me.fldMPC = New DevExpress.XtraReports.UI.XRLabel()
         Me.TopMarginBand1 = New DevExpress.XtraReports.UI.TopMarginBand()
         Me.BottomMarginBand1 = New DevExpress.XtraReports.UI.BottomMarginBand()
-        Me.RmIzvjestaji1 = New BelneRio.RMIzvjestaji()
+        Me.RmIzvjestaji1 = New LineWin.RMIzvjestaji()
         CType(Me.RmIzvjestaji1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
         '
@@ -539,7 +538,7 @@ Partial Class RMLabeleReport3x8DC3
     Friend WithEvents XrLabel3 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents XrLabel2 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents XrLabel1 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents RmIzvjestaji1 As BelneRio.RMIzvjestaji
+    Friend WithEvents RmIzvjestaji1 As LineWin.RMIzvjestaji
     Friend WithEvents lblTKM As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents XrLabel5 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents lblMojaFirma As DevExpress.XtraReports.UI.XRLabel
@@ -562,4 +561,3 @@ Partial Class RMLabeleReport3x8DC3
     Friend WithEvents XrLabel20 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents XrLabel19 As DevExpress.XtraReports.UI.XRLabel
 End Class
-End Namespace

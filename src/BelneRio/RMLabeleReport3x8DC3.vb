@@ -3,7 +3,6 @@ Imports System.Data.SqlClient
 Imports DevExpress.XtraReports.UI.XRControl
 Imports DevExpress.XtraReports.UI
 
-Namespace Global.BelneRio
 ''' <summary>
 ''' Three-column A4 label sheet whose data is fetched and expanded in the constructor. The detail
 ''' band sorts by RMS_SIFRA, so copies of an article print together whatever order the rows are
@@ -339,4 +338,3 @@ Optional PopustPos As Decimal = 0)
     End Sub
 
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class RMLabeleReport3x8FAIK
     Inherits DevExpress.XtraReports.UI.XtraReport
@@ -43,7 +42,7 @@ Partial Class RMLabeleReport3x8FAIK
         Me.fldMPC = New DevExpress.XtraReports.UI.XRLabel()
         Me.TopMarginBand1 = New DevExpress.XtraReports.UI.TopMarginBand()
         Me.BottomMarginBand1 = New DevExpress.XtraReports.UI.BottomMarginBand()
-        Me.RmIzvjestaji1 = New BelneRio.RMIzvjestaji()
+        Me.RmIzvjestaji1 = New LineWin.RMIzvjestaji()
         CType(Me.RmIzvjestaji1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
         '
@@ -427,4 +426,3 @@ Partial Class RMLabeleReport3x8FAIK
     Friend WithEvents lblDrzava As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents XrLabel16 As DevExpress.XtraReports.UI.XRLabel
 End Class
-End Namespace

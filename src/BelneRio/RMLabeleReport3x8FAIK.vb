@@ -3,7 +3,6 @@ Imports DevExpress.XtraBars, DevExpress.XtraGrid, DevExpress.XtraPrinting
 Imports DevExpress.XtraReports.UI                       ' Image, Data
 Imports DevExpress.XtraPrinting.Barcode
 Imports System.ServiceModel
-Namespace Global.BelneRio
 Public Class RMLabeleReport3x8FAIK
 
     Public Sub New(ByVal RMZ_ID As Integer, ByVal VS As Byte, ByVal Sort As String, ByVal isKolicinske As Boolean, ByVal isPaketi As Boolean, Optional ByVal DT As DataTable = Nothing, Optional ByVal Sklad As Short = 0, Optional ByVal BezCrta As Boolean = False, Optional PozivIzPomDok As Boolean = False, Optional ByVal VD As Short = 0, Optional ByVal KaoMPC As Boolean = False, Optional ByVal PopustPos As Decimal = Decimal.Zero)
@@ -13,7 +12,7 @@ Public Class RMLabeleReport3x8FAIK
 
         If DT Is Nothing Then
             Try
-                Dim client = New BelneRio.CloudRMServisi.CloudRMServisiClient
+                Dim client = New LineWin.CloudRMServisi.CloudRMServisiClient
                 Dim serverError As String = String.Empty
 
                 client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
@@ -37,7 +36,7 @@ Public Class RMLabeleReport3x8FAIK
             End Try
         Else
 
-            Dim client = New BelneRio.CloudRM.CloudRMClient
+            Dim client = New LineWin.CloudRM.CloudRMClient
             Dim serverError As String = ""
 
             client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
@@ -217,4 +216,3 @@ Public Class RMLabeleReport3x8FAIK
     End Sub
 
 End Class
-End Namespace

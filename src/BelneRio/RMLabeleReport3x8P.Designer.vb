@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class RMLabeleReport3x8P
     Inherits DevExpress.XtraReports.UI.XtraReport
@@ -34,7 +33,7 @@ Partial Class RMLabeleReport3x8P
         Me.fldMPC = New DevExpress.XtraReports.UI.XRLabel()
         Me.TopMarginBand1 = New DevExpress.XtraReports.UI.TopMarginBand()
         Me.BottomMarginBand1 = New DevExpress.XtraReports.UI.BottomMarginBand()
-        Me.RmIzvjestaji1 = New BelneRio.RMIzvjestaji()
+        Me.RmIzvjestaji1 = New LineWin.RMIzvjestaji()
         CType(Me.RmIzvjestaji1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
         '
@@ -234,8 +233,7 @@ Partial Class RMLabeleReport3x8P
     Friend WithEvents fldPakovanje As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents fldNaziv As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents XrLabel2 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents RmIzvjestaji1 As BelneRio.RMIzvjestaji
+    Friend WithEvents RmIzvjestaji1 As LineWin.RMIzvjestaji
     Friend WithEvents XrLabel1 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents lblTKM As DevExpress.XtraReports.UI.XRLabel
 End Class
-End Namespace

@@ -1,7 +1,6 @@
 Imports LineWin
 Imports DevExpress.XtraReports.UI
 
-Namespace Global.BelneRio
 ''' <summary>
 ''' A4 sheet of 24 labels, three across and filled across then down: 3 × 256 + 2 × 8 = 784 fits in
 ''' the 827 − 40 = 787 printable width.
@@ -272,4 +271,3 @@ Public Class RMLabeleReport3x8P
     End Sub
 
 End Class
-End Namespace

@@ -1,66 +1,9 @@
 Imports LineWin
 Imports DevExpress.XtraReports.UI
 
-Namespace Global.BelneRio
 Partial Public Class RMNarucenoIsporucenoReport
 	Inherits DevExpress.XtraReports.UI.XtraReport
 
-    Friend WithEvents Detail As DevExpress.XtraReports.UI.DetailBand
-    Friend WithEvents RmIzvjestaji1 As BelneRio.RMIzvjestaji
-    Friend WithEvents txtMojaFirma As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents txtTitle As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents txtSubTitle As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents txtCopyRight As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents lblIsporuceno As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents lblPotvrdjeno As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents lblNaruceno As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents lblUgovor As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents lblVrstaDok As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents lblDatoDok As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents lblDok As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents txtUser As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents lblTotal As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents GroupHeader1 As DevExpress.XtraReports.UI.GroupHeaderBand
-    Friend WithEvents GroupHeader2 As DevExpress.XtraReports.UI.GroupHeaderBand
-    Friend WithEvents GroupHeader3 As DevExpress.XtraReports.UI.GroupHeaderBand
-    Friend WithEvents GroupHeader4 As DevExpress.XtraReports.UI.GroupHeaderBand
-    Friend WithEvents lblError As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents lblRazlika As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents lblKatBroj As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents lblSifra As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents lblJM As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents lblJM2 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents lbnRazlika As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents XrLabel16 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents XrLabel17 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents XrLabel18 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents XrLabel19 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents XrLabel20 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents XrLabel23 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents XrLabel24 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents XrLabel25 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents XrLabel26 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents XrLabel27 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents XrLabel28 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents XrLabel29 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents XrLabel30 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents XrLabel31 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents XrLabel32 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents XrLabel47 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents XrLabel48 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents XrLabel49 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents XrLabel50 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents XrLabel51 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents XrLabel33 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents XrLabel43 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents XrLabel44 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents XrLabel45 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents XrLabel46 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents XrLabel52 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents XrLabel53 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents XrLabel54 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents XrLabel55 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents XrLabel56 As DevExpress.XtraReports.UI.XRLabel
 
     ''' <summary>
     ''' Builds the whole report in the constructor. Any exception in the outer block is written into
@@ -77,7 +20,7 @@ Partial Public Class RMNarucenoIsporucenoReport
 
             Dim Izv1 As New DataSet("Izvjestaji1")
 
-            Dim CloudRM As New BelneRio.CloudRM.CloudRMClient
+            Dim CloudRM As New LineWin.CloudRM.CloudRMClient
             CloudRM.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
             CloudRM.ClientCredentials.UserName.Password = gAutoLoginPassword
             CloudRM.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRM"))
@@ -356,4 +299,3 @@ Partial Public Class RMNarucenoIsporucenoReport
     End Sub
 
 End Class
-End Namespace

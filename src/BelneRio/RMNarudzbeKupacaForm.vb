@@ -5,7 +5,6 @@ Imports DevExpress.XtraGrid.Localization
 Imports DevExpress.XtraGrid.Views.Base
 Imports DevExpress.XtraGrid.Views.Grid.ViewInfo
 
-Namespace Global.BelneRio
 Partial Public Class RMNarudzbeKupacaForm
     Inherits DevExpress.XtraEditors.XtraForm
 
@@ -519,4 +518,3 @@ Partial Public Class RMNarudzbeKupacaForm
         End If
     End Sub
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class RMNormativReport
     Inherits DevExpress.XtraReports.UI.XtraReport
@@ -462,7 +461,7 @@ Partial Class RMNormativReport
     Friend WithEvents fldJM As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents fldNaziv As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents XrLabel1 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents RmIzvjestaji1 As BelneRio.RMIzvjestaji
+    Friend WithEvents RmIzvjestaji1 As LineWin.RMIzvjestaji
     Friend WithEvents lblSifra As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents lblKol As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents lblJM As DevExpress.XtraReports.UI.XRLabel
@@ -483,4 +482,3 @@ Partial Class RMNormativReport
     Friend WithEvents XrLabel3 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents lblKatBr As DevExpress.XtraReports.UI.XRLabel
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 Public Class RMNormativReport
     ''' <summary>
     ''' Builds the report for document kind vrsta, where isKalkulacija = 1 switches to costing mode.
@@ -166,4 +165,3 @@ Public Class RMNormativReport
 
 
 End Class
-End Namespace

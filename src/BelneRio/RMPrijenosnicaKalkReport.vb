@@ -1,14 +1,8 @@
 Imports LineWin
-Namespace Global.BelneRio
 Partial Public Class RMPrijenosnicaKalkReport
     Inherits DevExpress.XtraReports.UI.XtraReport
 
-    Protected decTotalZav As Decimal
 
-    Friend WithEvents fldKolicina As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents fldZavTR As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents fldZavisniV As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents fldZavisniSuma As DevExpress.XtraReports.UI.XRLabel
 
     Private Sub fldZavisniV_AfterPrint(sender As Object, e As EventArgs) Handles fldZavisniV.AfterPrint
         ' Adds the line amount already formatted on fldNaziv's BeforePrint into the group total.
@@ -36,4 +30,3 @@ Partial Public Class RMPrijenosnicaKalkReport
     End Sub
 
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class RadniNalogRascjepForm
     Inherits DevExpress.XtraEditors.XtraForm
@@ -359,4 +358,3 @@ Partial Class RadniNalogRascjepForm
     Friend WithEvents deZaDan As DevExpress.XtraEditors.DateEdit
     Friend WithEvents lblZaDan As DevExpress.XtraEditors.LabelControl
 End Class
-End Namespace

@@ -1,7 +1,6 @@
 Imports LineWin
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraGrid
-Namespace Global.BelneRio
 #Disable Warning IDE1006 ' Naming Styles
 ''' <summary>
 ''' Dialog with three modes chosen by Posiljalac: 0 splits quantities, 1 distributes material in
@@ -216,4 +215,3 @@ Public Class RadniNalogRascjepForm
         End If
     End Sub
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 Partial Class RadniNalogServisaForm
     Inherits DevExpress.XtraEditors.XtraForm
 
@@ -56,4 +55,3 @@ Partial Class RadniNalogServisaForm
     Friend WithEvents txtOznaka As DevExpress.XtraEditors.TextEdit
     Friend WithEvents colOznaka As DevExpress.XtraGrid.Columns.GridColumn
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class RadniNaloziServisi
     Inherits DevExpress.XtraEditors.XtraForm
@@ -360,4 +359,3 @@ Partial Class RadniNaloziServisi
     Friend WithEvents rgVrsta As DevExpress.XtraEditors.RadioGroup
     Friend WithEvents colRMZ_PodVD As DevExpress.XtraGrid.Columns.GridColumn
 End Class
-End Namespace

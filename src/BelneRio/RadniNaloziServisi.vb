@@ -10,7 +10,6 @@ Imports DevExpress.XtraBars
 Imports System.Text
 
 
-Namespace Global.BelneRio
 Public Class RadniNaloziServisi
 
     Private _SetCallback As SetNapomeneDelegat
@@ -231,4 +230,3 @@ Public Class RadniNaloziServisi
         PopulateGridDnevnihFaktura()
     End Sub
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class RatesForm
     Inherits DevExpress.XtraEditors.XtraForm
@@ -484,4 +483,3 @@ Partial Class RatesForm
     Friend WithEvents PrintGControl As DevExpress.XtraPrinting.PrintingSystem
     Friend WithEvents PrintableComponentLink1 As DevExpress.XtraPrinting.PrintableComponentLink
 End Class
-End Namespace

@@ -1,9 +1,8 @@
 Imports LineWin
 Imports DevExpress.XtraEditors.Controls
 Imports DevExpress.XtraGrid.Views.Base
-Imports BelneRio.CloudHotel
+Imports LineWin.CloudHotel
 
-Namespace Global.BelneRio
 Public Class RatesForm
     ''' <summary>
     ''' The layout file sits in the Windows user's Documents under a fixed name, so every
@@ -569,4 +568,3 @@ Public Class RatesForm
       
 
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class RealAutoFakture
     Inherits DevExpress.XtraEditors.XtraForm
@@ -754,4 +753,3 @@ Partial Class RealAutoFakture
     Friend WithEvents col_IzlazPorezV As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents ceIPPrethodniMjesec As DevExpress.XtraEditors.CheckEdit
 End Class
-End Namespace

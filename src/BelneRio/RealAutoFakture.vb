@@ -7,7 +7,6 @@ Imports DevExpress.XtraGrid.Views.Base
 Imports DevExpress.XtraGrid.Views.Grid
 Imports DevExpress.XtraGrid.Views.Grid.ViewInfo
 
-Namespace Global.BelneRio
 Public Class RealAutoFakture
 
     Private selektiranO As GridCheckMarkSelection
@@ -843,4 +842,3 @@ Public Class RealAutoFakture
     End Class
 
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class RealObjektiForm
     Inherits DevExpress.XtraEditors.XtraForm
@@ -624,4 +623,3 @@ Partial Class RealObjektiForm
     Friend WithEvents col_BrojProstora As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents col_Upotrebi As DevExpress.XtraGrid.Columns.GridColumn
 End Class
-End Namespace

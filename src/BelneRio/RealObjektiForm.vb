@@ -3,7 +3,6 @@ Imports System.IO
 Imports DevExpress.XtraEditors.Controls
 Imports DevExpress.XtraGrid.Views.Grid
 
-Namespace Global.BelneRio
 Public Class RealObjektiForm
 
     Dim isLockedWindow As Boolean
@@ -568,4 +567,3 @@ Public Class RealObjektiForm
         Return True
     End Function
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class RealReportForm
     Inherits DevExpress.XtraEditors.XtraForm
@@ -320,4 +319,3 @@ Partial Class RealReportForm
     Friend WithEvents colPOVRSINA As DevExpress.XtraPivotGrid.PivotGridField
     Friend WithEvents colFAKTURNAPOVRSINA As DevExpress.XtraPivotGrid.PivotGridField
 End Class
-End Namespace

@@ -11,7 +11,6 @@ Imports DevExpress.XtraGrid.Views.BandedGrid
 Imports DevExpress.XtraGrid.Columns
 Imports DevExpress.XtraPivotGrid
 
-Namespace Global.BelneRio
 Public Class RealReportForm
     Private putDoXML As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Line_RealReportForm_GV.xml"
     Dim isLoading As Boolean = True
@@ -60,7 +59,7 @@ Public Class RealReportForm
         Dim Output As String = ""
         Dim CloseOK As Boolean = False
 
-        Dim SiriliClient As BelneRio.CloudRealEstate.CloudRealClient = New BelneRio.CloudRealEstate.CloudRealClient()
+        Dim SiriliClient As LineWin.CloudRealEstate.CloudRealClient = New LineWin.CloudRealEstate.CloudRealClient()
         SiriliClient.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
         SiriliClient.ClientCredentials.UserName.Password = gAutoLoginPassword
         SiriliClient.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudReal"))
@@ -255,4 +254,3 @@ Public Class RealReportForm
     End Sub
 
 End Class
-End Namespace

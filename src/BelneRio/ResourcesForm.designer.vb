@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class ResourcesForm
     Inherits DevExpress.XtraEditors.XtraForm
@@ -736,4 +735,3 @@ Partial Class ResourcesForm
     Friend WithEvents cmdInfo As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents cmdCSV As DevExpress.XtraEditors.SimpleButton
 End Class
-End Namespace

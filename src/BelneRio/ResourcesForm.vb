@@ -23,7 +23,6 @@ Imports DevExpress.XtraPrinting.Control
 Imports DevExpress.XtraPrinting.BarCode
 Imports DevExpress.XtraReports.UI
 
-Namespace Global.BelneRio
 Public Class ResourcesForm
 
     ''' <summary>
@@ -162,7 +161,7 @@ Public Class ResourcesForm
         Dim OutputParam As String = ""
 
         ' Web Service Object
-        Dim WSR As BelneRio.CloudHotel.CloudHotelClient = New BelneRio.CloudHotel.CloudHotelClient
+        Dim WSR As LineWin.CloudHotel.CloudHotelClient = New LineWin.CloudHotel.CloudHotelClient
         ' Credentials
         WSR.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
         WSR.ClientCredentials.UserName.Password = gAutoLoginPassword
@@ -266,7 +265,7 @@ Public Class ResourcesForm
         Dim OutputParam As String = ""
 
         ' Web Service Object
-        Dim WSR As BelneRio.CloudHotel.CloudHotelClient = New BelneRio.CloudHotel.CloudHotelClient
+        Dim WSR As LineWin.CloudHotel.CloudHotelClient = New LineWin.CloudHotel.CloudHotelClient
         ' Credentials
         WSR.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
         WSR.ClientCredentials.UserName.Password = gAutoLoginPassword
@@ -326,7 +325,7 @@ Public Class ResourcesForm
         Dim OutputParam As String = ""
 
         ' Web Service Object
-        Dim WSR As BelneRio.CloudHotel.CloudHotelClient = New BelneRio.CloudHotel.CloudHotelClient
+        Dim WSR As LineWin.CloudHotel.CloudHotelClient = New LineWin.CloudHotel.CloudHotelClient
         ' Credentials
         WSR.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
         WSR.ClientCredentials.UserName.Password = gAutoLoginPassword
@@ -440,7 +439,7 @@ Public Class ResourcesForm
         Rezultat = New DataSet
 
         ' Web Service Object
-        Dim WSR As BelneRio.CloudHotel.CloudHotelClient = New BelneRio.CloudHotel.CloudHotelClient
+        Dim WSR As LineWin.CloudHotel.CloudHotelClient = New LineWin.CloudHotel.CloudHotelClient
         ' Credentials
         WSR.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
         WSR.ClientCredentials.UserName.Password = gAutoLoginPassword
@@ -500,7 +499,7 @@ Public Class ResourcesForm
         Dim Rezultat As New DataSet
 
         ' Web Service Object
-        Dim WSR As BelneRio.CloudHotel.CloudHotelClient = New BelneRio.CloudHotel.CloudHotelClient
+        Dim WSR As LineWin.CloudHotel.CloudHotelClient = New LineWin.CloudHotel.CloudHotelClient
         ' Credentials
         WSR.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
         WSR.ClientCredentials.UserName.Password = gAutoLoginPassword
@@ -1398,4 +1397,3 @@ Public Class ResourcesForm
 #End Region
 
 End Class
-End Namespace

@@ -9,7 +9,6 @@ Imports DevExpress.XtraGrid.Views.Base
 Imports DevExpress.XtraGrid.Views.Grid
 Imports DevExpress.Spreadsheet
 
-Namespace Global.BelneRio
 Partial Public Class ReversiForm
     Inherits XtraForm
 
@@ -587,4 +586,3 @@ Partial Public Class ReversiForm
 
 
 End Class
-End Namespace

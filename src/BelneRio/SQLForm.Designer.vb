@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class SQLForm
     Inherits DevExpress.XtraEditors.XtraForm
@@ -439,4 +438,3 @@ Partial Class SQLForm
     Friend WithEvents btnSelectAllCopy As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents ceDD As DevExpress.XtraEditors.CheckEdit
 End Class
-End Namespace

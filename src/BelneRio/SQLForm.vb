@@ -3,7 +3,6 @@ Imports System.ServiceModel
 Imports System.IO
 Imports System.Text.Encoding
 
-Namespace Global.BelneRio
 Public Class SQLForm
     ''' <summary>
     ''' True while the form loads, so the EditValueChanged handlers ignore the values set while the
@@ -272,7 +271,7 @@ Public Class SQLForm
         Dim isImaSumm As Boolean = False
         Dim imaTip As String = ""
         '
-        Dim x As New BelneRio.CloudCommon.CloudCommonClient()
+        Dim x As New LineWin.CloudCommon.CloudCommonClient()
         'pristupni parametri - user & pass        
         x.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
         x.ClientCredentials.UserName.Password = gAutoLoginPassword
@@ -331,7 +330,7 @@ Public Class SQLForm
         Dim ret As New DataSet("DS")
         Dim isSuccess As Boolean = False
 
-        Dim x As New BelneRio.CloudRMServisi5.CloudRMServisi5Client
+        Dim x As New LineWin.CloudRMServisi5.CloudRMServisi5Client
         'do user&password        
         x.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
         x.ClientCredentials.UserName.Password = gAutoLoginPassword
@@ -357,7 +356,7 @@ Public Class SQLForm
         Dim ret As New DataSet("DS")
         Dim isSuccess As Boolean = False
 
-        Dim x As New BelneRio.CloudRMServisi5.CloudRMServisi5Client
+        Dim x As New LineWin.CloudRMServisi5.CloudRMServisi5Client
         'do user&password        
         x.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
         x.ClientCredentials.UserName.Password = gAutoLoginPassword
@@ -469,7 +468,7 @@ Public Class SQLForm
         Dim strMsg As String = ""
         '
         Dim isSuccess As Boolean = False
-        Dim x As New BelneRio.CloudCommon.CloudCommonClient()
+        Dim x As New LineWin.CloudCommon.CloudCommonClient()
         'pristupni parametri - user & pass        
         x.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
         x.ClientCredentials.UserName.Password = gAutoLoginPassword
@@ -606,7 +605,7 @@ Public Class SQLForm
         '
         Dim DTRet As New DataTable("DTRet")
 
-        Dim x As New BelneRio.CloudRMServisi3.CloudRMServisi3Client
+        Dim x As New LineWin.CloudRMServisi3.CloudRMServisi3Client
         'pristupni parametri - user & pass        
         x.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
         x.ClientCredentials.UserName.Password = gAutoLoginPassword
@@ -1007,8 +1006,8 @@ Public Class SQLForm
 
     Private Sub btnExportCSV_Click(sender As Object, e As EventArgs) Handles btnExportCSV.Click
 
-        Dim proxy As BelneRio.CloudAlati.CloudAlatiClient
-        proxy = New BelneRio.CloudAlati.CloudAlatiClient
+        Dim proxy As LineWin.CloudAlati.CloudAlatiClient
+        proxy = New LineWin.CloudAlati.CloudAlatiClient
         proxy.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
         proxy.ClientCredentials.UserName.Password = gAutoLoginPassword
         proxy.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudAlati"))
@@ -1220,4 +1219,3 @@ Public Class SQLForm
         End If
     End Sub
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class SSInventuraSta
     Inherits DevExpress.XtraEditors.XtraForm
@@ -238,4 +237,3 @@ Partial Class SSInventuraSta
     Friend WithEvents cboStatus As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents ceRashod As DevExpress.XtraEditors.CheckEdit
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 Public Class SSInventuraSta
     ''' <summary>
     ''' Stays True until Load has filled the fields, so focus changes during Load don't trigger the
@@ -291,4 +290,3 @@ Public Class SSInventuraSta
         Me.Close()
     End Sub
 End Class
-End Namespace

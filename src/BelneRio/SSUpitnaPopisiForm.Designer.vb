@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class SSUpitnaPopisiForm
     Inherits DevExpress.XtraEditors.XtraForm
@@ -248,4 +247,3 @@ Partial Class SSUpitnaPopisiForm
     Friend WithEvents chkBezIznosa As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents cePoDatumuNaloga As DevExpress.XtraEditors.CheckEdit
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 Public Class SSUpitnaPopisiForm
 
     Dim isLoading As Boolean
@@ -76,4 +75,3 @@ Public Class SSUpitnaPopisiForm
         tool.ShowRibbonPreview()
     End Sub
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class SVPostavkeForm
     Inherits DevExpress.XtraEditors.XtraForm
@@ -376,4 +375,3 @@ Partial Class SVPostavkeForm
     Friend WithEvents lblDefaults As DevExpress.XtraEditors.LabelControl
     Friend WithEvents lblServis As DevExpress.XtraEditors.LabelControl
 End Class
-End Namespace

@@ -2,7 +2,6 @@ Imports LineWin
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraPrinting
 Imports System.ComponentModel
-Namespace Global.BelneRio
 Public Class SVPostavkeForm
 
     Private myID As Integer = -1
@@ -401,4 +400,3 @@ Public Class SVPostavkeForm
     End Sub
 
 End Class
-End Namespace

@@ -1,8 +1,7 @@
 Imports LineWin
 Imports DevExpress.XtraReports.UI
-Imports BelneRio.CloudRM
+Imports LineWin.CloudRM
 
-Namespace Global.BelneRio
 Public Class TKUReport
 
     ''' <summary>
@@ -76,7 +75,7 @@ Public Class TKUReport
     End Sub
 
     Private Sub FixedResursi()
-        Me.txtMojaFirma.Text = BelneRio.modMain.GetFirma.FirmaIme
+        Me.txtMojaFirma.Text = LineWin.modMain.GetFirma.FirmaIme
         Me.txtCopyRight.Text = My.Application.Info.Copyright
         If modMain.GetFirma.DatumNaDokumentima Then
             ' Prezime must hold at least one character.
@@ -87,4 +86,3 @@ Public Class TKUReport
     End Sub
 
 End Class
-End Namespace

@@ -19,12 +19,11 @@ Imports System.ServiceModel
 Imports System.Data
 Imports System.Drawing.Printing
 Imports System.Linq
-Imports Belnerio.modPrinting
+Imports LineWin.modPrinting
 Imports ICSharpCode.SharpZipLib
 Imports System.Net
 Imports System.Web.Script.Serialization
 
-Namespace Global.BelneRio
 Partial Public Class TouchPOSForm
     Inherits XtraForm
 
@@ -50,12 +49,8 @@ Partial Public Class TouchPOSForm
 #Region "Propertyji i private varijable"
 
 
-    Dim cTRING As classTringXML
-    Dim cNSC As classNSCtxt
-    Dim cCONFIG As classConfig
 
 
-    Dim bRazmjenaUToku As Boolean
 
 #End Region
 
@@ -132,7 +127,7 @@ Partial Public Class TouchPOSForm
             Next
 
 
-            Dim sRMPOS As New BelneRio.CloudRMPOSRazmjena.CloudRMPOSRazmjenaClient
+            Dim sRMPOS As New LineWin.CloudRMPOSRazmjena.CloudRMPOSRazmjenaClient
             Dim sTXT As String = ""
             Dim sVER As Integer = 0
 
@@ -285,4 +280,3 @@ Partial Public Class TouchPOSForm
 
 
 End Class
-End Namespace

@@ -9,61 +9,17 @@ Imports DevExpress.XtraGrid.Views.Grid
 Imports DevExpress.XtraLayout
 Imports DevExpress.XtraGrid.Views.BandedGrid
 Imports DevExpress.XtraGrid.Views.Base
-Imports BelneRio.modConstants
-Imports BelneRio.modLWData
-Imports BelneRio.modPomocneFunkcije
-Imports BelneRio.modZajednicke
-Namespace Global.BelneRio
+Imports LineWin.modConstants
+Imports LineWin.modLWData
+Imports LineWin.modPomocneFunkcije
+Imports LineWin.modZajednicke
 Partial Public Class TouchPOSForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents GCRacun As DevExpress.XtraGrid.GridControl
-    Friend WithEvents AdvGrid As DevExpress.XtraGrid.Views.BandedGrid.AdvBandedGridView
-    Friend WithEvents advRMS_ID As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
-    Friend WithEvents advRMS_SIFRA As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
-    Friend WithEvents advRMZ_ID As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
-    Friend WithEvents advRMS_IZLAZ As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
-    Friend WithEvents advRMS_POPUSTPOS As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
-    Friend WithEvents advRMS_IZLAZNV As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
-    Friend WithEvents advRMS_IZLAZMARZAV As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
-    Friend WithEvents advRMS_IZLAZVPV As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
-    Friend WithEvents advRMS_IZLAZPOREZV As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
-    Friend WithEvents advRMS_IZLAZMPV As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
-    Friend WithEvents btnStolovi As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents lblTotalRacun As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents btnInstrukcijeChk As DevExpress.XtraEditors.CheckButton
-    Friend WithEvents advRMS_DODATNIOPIS As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
 
-    Private narudzbeNa As KomeNarudzba
-    ''' <summary>
-    ''' While True, the administration, table and order buttons return without acting.
-    ''' </summary>
-    Private presretniEnterKartice As Boolean
-    Private clKonobar As classUser
-    Private myArtikalStruktura As ArtikalStruktura
-    Private clSta As classRMSta
-    Private drSkladPOS As DataRow
-    Private drProdavnica As DataRow
-    Private myVS As VrsteSkladista
 
-    ''' <summary>
-    ''' Shared by DodajStavku and SkiniStavku, and each call overwrites them.
-    ''' </summary>
-    Dim staID As Integer
-    Dim zagID As Integer
-    Private Const StoTable As String = "Sto/Table"
 
-    ''' <summary>
-    ''' 0 means no table is chosen. btnNarudzba_Click sets 100 for a quick order and resets it to 0
-    ''' after payment or a quick order.
-    ''' </summary>
-    Dim brojStola As Short
-    Private myKupac As KupacPrimalacStrukturaPOS
-    Private bJeLiAB As Boolean
-    Private trenutniDelegatPrinta As DelegatPrintaEnum
 
-    Dim dtSnimanja As DataTable
-    Dim SnimiThread As Thread
 
 #Region "Racuni"
     Private Sub DodajStavku(ByVal Sifra As String, ByVal Instrukcije As String, ByVal Kolicina As Decimal,
@@ -454,4 +410,3 @@ Partial Public Class TouchPOSForm
     End Sub
 
 End Class
-End Namespace

@@ -2,7 +2,6 @@ Imports LineWin
 Imports DevExpress.XtraGrid.Views.Grid
 Imports DevExpress.XtraEditors.Repository
 Imports DevExpress.XtraPrinting
-Namespace Global.BelneRio
 Partial Class UgovoriODForm
     Inherits DevExpress.XtraEditors.XtraForm
 
@@ -49,4 +48,3 @@ Partial Class UgovoriODForm
     Friend WithEvents txtNapomena As DevExpress.XtraEditors.TextEdit
     Friend WithEvents colUG_NAPOMENA As DevExpress.XtraGrid.Columns.GridColumn
 End Class
-End Namespace

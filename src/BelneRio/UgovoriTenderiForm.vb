@@ -15,70 +15,16 @@ Imports DevExpress.XtraSpreadsheet.Commands
 Imports DevExpress.XtraSpreadsheet.Model
 Imports DevExpress.XtraTreeList
 Imports DevExpress.XtraTreeList.Nodes
-Imports BelneRio.modPomocneFunkcije
-Imports BelneRio.modConstants
+Imports LineWin.modPomocneFunkcije
+Imports LineWin.modConstants
 
 
-Namespace Global.BelneRio
 Partial Public Class UgovoriTenderiForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private isNew As Boolean, isLoading As Boolean
-    Private myFazRowIndex As Integer, myFasRowIndex As Integer
-    Private dtZag As DataTable, dtSta As DataTable
-    Private zagid As Integer, staid As Integer
-    Private trenutnoPravo As Short
 
-    Private cPartner As classPartneri
-    Private cKonto As classKonta
 
-    Private SnimiStaThread As Threading.Thread
-    Private myArtikalStruktura As modConstants.ArtikalStruktura
-    Private myOldSifra As String
 
-    Friend WithEvents cboGodinaOd As DevExpress.XtraEditors.ComboBoxEdit
-    Friend WithEvents SCC As DevExpress.XtraEditors.SplitContainerControl
-    Friend WithEvents GCZag As DevExpress.XtraGrid.GridControl
-    Friend WithEvents GVZag As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents colUG_ID As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colUG_BROJUGOVORA As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colUG_DATUMUGOVORA As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colUG_NASLOV As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colUG_DDC As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents GCSta As DevExpress.XtraGrid.GridControl
-    Friend WithEvents GVSta As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents colUGS_ID As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colUGS_SIFRA As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colART_NAZIV As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents btnNovoZaglavlje As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents btnIzmjeniZaglavlje As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents btnNovaStavka As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents btnIzlaz As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents pnlZag As DevExpress.XtraEditors.PanelControl
-    Friend WithEvents btnOtkaziZag As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents deDatum As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents txtBroj As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents lbnPartner As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents txtPartner As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents txtNapomena As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents txtAnexUgovora As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents ceUkupnaVrijednost As DevExpress.XtraEditors.CalcEdit
-    Friend WithEvents pnlSta As DevExpress.XtraEditors.SplitContainerControl
-    Friend WithEvents txtSifra As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents lblSifra As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents lbnNaziv As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents btnOtkaziSta As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents ceKolicina As DevExpress.XtraEditors.CalcEdit
-    Friend WithEvents ceMPC As DevExpress.XtraEditors.CalcEdit
-    Friend WithEvents ceVPC As DevExpress.XtraEditors.CalcEdit
-    Friend WithEvents cePopustPos As DevExpress.XtraEditors.CalcEdit
-    Friend WithEvents rgVrstaPopusta As DevExpress.XtraEditors.RadioGroup
-    Friend WithEvents deDatumVrijediDo As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents txtKonto As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents lbnKonto As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents ceAktivno As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents MRUNaslov As DevExpress.XtraEditors.MRUEdit
-    Friend WithEvents txtNapomenaSta As DevExpress.XtraEditors.TextEdit
 
     Private Function SnimiStavku() As Boolean
         Dim myRow As DataRow
@@ -604,4 +550,3 @@ Partial Public Class UgovoriTenderiForm
 
 End Class
 
-End Namespace

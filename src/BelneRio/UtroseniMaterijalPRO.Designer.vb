@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class UtroseniMaterijalPRO
     Inherits DevExpress.XtraEditors.XtraForm
@@ -413,4 +412,3 @@ Partial Class UtroseniMaterijalPRO
     Friend WithEvents PrintGControl As DevExpress.XtraPrinting.PrintingSystem
     Friend WithEvents PrintableComponentLink1 As DevExpress.XtraPrinting.PrintableComponentLink
 End Class
-End Namespace

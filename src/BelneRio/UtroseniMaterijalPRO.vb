@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 Public Class UtroseniMaterijalPRO
 
     Private cArtikal As classArtikal
@@ -180,4 +179,3 @@ Public Class UtroseniMaterijalPRO
     End Sub
 
 End Class
-End Namespace

@@ -1,6 +1,6 @@
 Imports LineWin
-Imports BelneRio.modPomocneFunkcije
-Imports BelneRio.modMain
+Imports LineWin.modPomocneFunkcije
+Imports LineWin.modMain
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraEditors.Controls
 Imports DevExpress.XtraGrid
@@ -8,57 +8,12 @@ Imports DevExpress.XtraGrid.Views.base
 Imports DevExpress.XtraGrid.Views.Grid
 Imports DevExpress.XtraGrid.Columns
 Imports System.ServiceModel
-Imports BelneRio.CloudAlati
+Imports LineWin.CloudAlati
 
-Namespace Global.BelneRio
 Partial Public Class VirmaniForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private isNew As Boolean
-    ''' <summary>
-    ''' While True, comboOpcije_SelectedIndexChanged does nothing. This is used when the menu index
-    ''' is reset in code.
-    ''' </summary>
-    Private isLoading As Boolean
-    ''' <summary>
-    ''' Grid row handle that Snimi selects and focuses after a save.
-    ''' </summary>
-    Private myRowIndex As Integer
-    ''' <summary>
-    ''' Path of the grid layout XML file that is saved, restored and deleted by the user-settings
-    ''' options.
-    ''' </summary>
-    Private putDoXML As String
-    ''' <summary>
-    ''' Id written into the row before saving. The server's returned id then replaces it.
-    ''' </summary>
-    Private myID As Integer
-    Private selektiranO As GridCheckMarkSelection
 
-    Friend WithEvents GControl As DevExpress.XtraGrid.GridControl
-    Friend WithEvents GView As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents txtVI_MJESTO As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents txtVI_DATUM As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents colVI_VIRMANID As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents txtVI_PRIM As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents txtVI_SVRHA As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents txtVI_UPLATIO As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents txtVI_PNB As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents txtVI_BUORG As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents txtVI_DO As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents txtVI_OD As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents txtVI_OPCINA As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents txtVI_VRSTAP As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents txtVI_VRSTAU As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents txtVI_BPO As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents txtVI_RAC2 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents txtVI_RAC1 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents lblVI_RAC1 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents txtVI_HITNO As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents ceVI_KM As DevExpress.XtraEditors.CalcEdit
-    Friend WithEvents comboOpcije As DevExpress.XtraEditors.ImageComboBoxEdit
-    Friend WithEvents cboTipVirmana As DevExpress.XtraEditors.ComboBoxEdit
-    Friend WithEvents SFD As Windows.Forms.SaveFileDialog
 
     ''' <summary>
     ''' Each item is (caption, value, image index). The value equals the item's position, and
@@ -348,7 +303,7 @@ Partial Public Class VirmaniForm
             Dim ds As New DataSet("ImportSubvencije")
             ds.Tables.Add(DT)
 
-            Dim Klijent As New BelneRio.CloudAlati.CloudAlatiClient
+            Dim Klijent As New LineWin.CloudAlati.CloudAlatiClient
             Klijent.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
             Klijent.ClientCredentials.UserName.Password = gAutoLoginPassword
             Klijent.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudAlati"))
@@ -436,7 +391,7 @@ Partial Public Class VirmaniForm
             sVirmani = sb.ToString
 
             Dim sRet As String = ""
-            Dim Klijent As New BelneRio.CloudAlati.CloudAlatiClient
+            Dim Klijent As New LineWin.CloudAlati.CloudAlatiClient
             Klijent.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
             Klijent.ClientCredentials.UserName.Password = gAutoLoginPassword
             Klijent.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudAlati"))
@@ -702,4 +657,3 @@ Partial Public Class VirmaniForm
 
 End Class
 
-End Namespace

@@ -12,7 +12,6 @@ Imports Microsoft.Win32
 Imports System.ServiceModel
 Imports System.Text
 
-Namespace Global.BelneRio
 Partial Public Class VirmaniForm
     Inherits XtraForm
 
@@ -637,4 +636,3 @@ Partial Public Class VirmaniForm
     End Sub
 
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class VirmaniPlateForm
     Inherits DevExpress.XtraEditors.XtraForm
@@ -452,4 +451,3 @@ Partial Class VirmaniPlateForm
     Friend WithEvents ceZdrNezZbirno As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents ceJIBObrJed As DevExpress.XtraEditors.CheckEdit
 End Class
-End Namespace

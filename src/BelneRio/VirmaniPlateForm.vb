@@ -3,7 +3,7 @@ Imports ICSharpCode.SharpZipLib.Zip
 Imports System.Windows.Forms
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraGrid.Views.Grid
-Imports BelneRio.modConstants
+Imports LineWin.modConstants
 Imports DevExpress.XtraReports
 Imports DevExpress.XtraGrid.Calc
 Imports DevExpress.XtraSpreadsheet
@@ -12,10 +12,9 @@ Imports DevExpress.XtraGrid.Columns
 Imports DevExpress.XtraGrid
 Imports System.Data.SqlClient
 Imports System.ServiceModel
-Imports BelneRio.OpcijeBL
-Imports BelneRio.modMain
+Imports LineWin.OpcijeBL
+Imports LineWin.modMain
 
-Namespace Global.BelneRio
 Public Class VirmaniPlateForm
     Public Delegate Sub SnimiPromjeneDelegat(ByVal iNacin As Short)
 
@@ -262,7 +261,7 @@ Public Class VirmaniPlateForm
         Dim myDT As New DataTable("Evidencija")
         Dim myERR As String = ""
 
-        Dim myclient As New BelneRio.SolreRel.SolreRelClient
+        Dim myclient As New LineWin.SolreRel.SolreRelClient
         myclient.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
         myclient.ClientCredentials.UserName.Password = gAutoLoginPassword
         myclient.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("SolreRel"))
@@ -304,7 +303,7 @@ Public Class VirmaniPlateForm
         End If
 
 
-        Dim myClient As New BelneRio.SolreRel.SolreRelClient
+        Dim myClient As New LineWin.SolreRel.SolreRelClient
         myClient.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
         myClient.ClientCredentials.UserName.Password = gAutoLoginPassword
         myClient.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("SolreRel"))
@@ -328,7 +327,7 @@ Public Class VirmaniPlateForm
             Exit Sub
         End If
 
-        Dim myClient1 As New BelneRio.SolreRel.SolreRelClient
+        Dim myClient1 As New LineWin.SolreRel.SolreRelClient
         myClient1.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
         myClient1.ClientCredentials.UserName.Password = gAutoLoginPassword
         myClient1.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("SolreRel"))
@@ -497,4 +496,3 @@ Public Class VirmaniPlateForm
     End Sub
 
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 Partial Class VolonteriForm
     Inherits DevExpress.XtraEditors.XtraForm
 
@@ -1184,4 +1183,3 @@ Partial Class VolonteriForm
     End Sub
 
 End Class
-End Namespace

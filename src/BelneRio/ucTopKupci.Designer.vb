@@ -1,5 +1,4 @@
 Imports LineWin
-Namespace Global.BelneRio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class ucTopKupci
     Inherits System.Windows.Forms.UserControl
@@ -191,4 +190,3 @@ Partial Class ucTopKupci
     Friend WithEvents ProgressStanja As DevExpress.XtraWaitForm.ProgressPanel
 
 End Class
-End Namespace

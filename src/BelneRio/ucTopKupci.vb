@@ -1,7 +1,6 @@
 Imports LineWin
 Imports System.ServiceModel
 
-Namespace Global.BelneRio
 Public Class ucTopKupci
 
     Private WithEvents wSVC As CloudDashboard.CloudDashboardClient
@@ -57,4 +56,3 @@ Public Class ucTopKupci
     End Sub
 
 End Class
-End Namespace
