@@ -1526,4 +1526,38 @@ Partial Class ALPutniNaloziReport
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
 
     End Sub
+
+    Friend WithEvents XrLabel63 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel62 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel61 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel60 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel59 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel58 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel57 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel56 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel55 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel54 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel53 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel52 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel51 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel50 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel49 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel48 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel47 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel46 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel45 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel44 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel43 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel42 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrShape29 As DevExpress.XtraReports.UI.XRShape
+    Friend WithEvents XrShape28 As DevExpress.XtraReports.UI.XRShape
+    Friend WithEvents XrShape24 As DevExpress.XtraReports.UI.XRShape
+    Friend WithEvents XrShape23 As DevExpress.XtraReports.UI.XRShape
+    Friend WithEvents XrShape22 As DevExpress.XtraReports.UI.XRShape
+    Friend WithEvents XrShape21 As DevExpress.XtraReports.UI.XRShape
+    Friend WithEvents XrShape20 As DevExpress.XtraReports.UI.XRShape
+    Friend WithEvents XrShape19 As DevExpress.XtraReports.UI.XRShape
+    Friend WithEvents XrShape18 As DevExpress.XtraReports.UI.XRShape
+    Friend WithEvents XrShape17 As DevExpress.XtraReports.UI.XRShape
+    Friend WithEvents XrShape16 As DevExpress.XtraReports.UI.XRShape
 End Class

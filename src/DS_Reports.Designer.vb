@@ -6,6 +6,50 @@ Partial Public Class DS_Reports
     
     Partial Public Class RAD1DataTable
         Inherits Global.System.Data.TypedTableBase(Of RAD1Row)
+        Private columnOBRJED As Global.System.Data.DataColumn
+        Private columnOBRJEDJIB As Global.System.Data.DataColumn
+        Private columnF11 As Global.System.Data.DataColumn
+        Private columnF11Z As Global.System.Data.DataColumn
+        Private columnOPCINA As Global.System.Data.DataColumn
+        Private columnADRESA As Global.System.Data.DataColumn
+        Private columnKANTON As Global.System.Data.DataColumn
+        Private columnTEL As Global.System.Data.DataColumn
+        Private columnF12 As Global.System.Data.DataColumn
+        Private columnF12Z As Global.System.Data.DataColumn
+        Private columnF13 As Global.System.Data.DataColumn
+        Private columnF13Z As Global.System.Data.DataColumn
+        Private columnF14 As Global.System.Data.DataColumn
+        Private columnF14Z As Global.System.Data.DataColumn
+        Private columnF15 As Global.System.Data.DataColumn
+        Private columnF15Z As Global.System.Data.DataColumn
+        Private columnF31 As Global.System.Data.DataColumn
+        Private columnF31A As Global.System.Data.DataColumn
+        Private columnF32 As Global.System.Data.DataColumn
+        Private columnF33 As Global.System.Data.DataColumn
+        Private columnF34 As Global.System.Data.DataColumn
+        Private columnF35 As Global.System.Data.DataColumn
+        Private columnF36 As Global.System.Data.DataColumn
+        Private columnF361 As Global.System.Data.DataColumn
+        Private columnF362 As Global.System.Data.DataColumn
+        Private columnF363 As Global.System.Data.DataColumn
+        Private columnF364 As Global.System.Data.DataColumn
+        Private columnF365 As Global.System.Data.DataColumn
+        Private columnF41 As Global.System.Data.DataColumn
+        Private columnF42 As Global.System.Data.DataColumn
+        Private columnF43 As Global.System.Data.DataColumn
+        Private columnF44 As Global.System.Data.DataColumn
+        Private columnF45 As Global.System.Data.DataColumn
+        Private columnF46 As Global.System.Data.DataColumn
+        Private columnF47 As Global.System.Data.DataColumn
+        Private columnF48 As Global.System.Data.DataColumn
+        Private columnF51 As Global.System.Data.DataColumn
+        Private columnF52 As Global.System.Data.DataColumn
+        Private columnF53 As Global.System.Data.DataColumn
+        Private columnF54 As Global.System.Data.DataColumn
+        Private columnF55 As Global.System.Data.DataColumn
+        Private columnF56 As Global.System.Data.DataColumn
+        Private columnF57 As Global.System.Data.DataColumn
+        Private columnF58 As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _

@@ -6,6 +6,45 @@ Partial Public Class DS_UCD
     
     Partial Public Class DTReversDataTable
         Inherits Global.System.Data.TypedTableBase(Of DTReversRow)
+        Private columnREZ_ID As Global.System.Data.DataColumn
+        Private columnREZ_SKLADISTE As Global.System.Data.DataColumn
+        Private columnSKLADISTE_OPIS As Global.System.Data.DataColumn
+        Private columnREZ_DOK As Global.System.Data.DataColumn
+        Private columnREZ_DATDOK As Global.System.Data.DataColumn
+        Private columnREZ_OBRJED As Global.System.Data.DataColumn
+        Private columnREZ_VD As Global.System.Data.DataColumn
+        Private columnVD_OPIS As Global.System.Data.DataColumn
+        Private columnREZ_PodVD As Global.System.Data.DataColumn
+        Private columnREZ_OTAC_ID As Global.System.Data.DataColumn
+        Private columnREZ_NAPOMENA As Global.System.Data.DataColumn
+        Private columnREZ_NAPOMENA2 As Global.System.Data.DataColumn
+        Private columnREZ_PARTNER As Global.System.Data.DataColumn
+        Private columnPARTNER_OPIS As Global.System.Data.DataColumn
+        Private columnREZ_PRIMALAC As Global.System.Data.DataColumn
+        Private columnREZ_PRIMALACOPIS As Global.System.Data.DataColumn
+        Private columnREZ_DPO As Global.System.Data.DataColumn
+        Private columnREZ_DOKPRATECI As Global.System.Data.DataColumn
+        Private columnREZ_DATDOKPRATECI As Global.System.Data.DataColumn
+        Private columnREZ_USERID As Global.System.Data.DataColumn
+        Private columnJUZER As Global.System.Data.DataColumn
+        Private columnREZ_ISPORUKA_NACIN As Global.System.Data.DataColumn
+        Private columnREZ_ISPORUKA_STATUS As Global.System.Data.DataColumn
+        Private columnREZ_ISPORUKA_BESPLATNA As Global.System.Data.DataColumn
+        Private columnREZ_ISPORUKA_BROJ As Global.System.Data.DataColumn
+        Private columnREZ_OVLASTENISERVIS As Global.System.Data.DataColumn
+        Private columnOVLASTENISERIVS_OPIS As Global.System.Data.DataColumn
+        Private columnRES_SIFRA As Global.System.Data.DataColumn
+        Private columnRES_SIFRAOPIS As Global.System.Data.DataColumn
+        Private columnART_KATBR As Global.System.Data.DataColumn
+        Private columnRES_KOLICINA As Global.System.Data.DataColumn
+        Private columnRES_VPC As Global.System.Data.DataColumn
+        Private columnRES_MPC As Global.System.Data.DataColumn
+        Private columnRES_VPV As Global.System.Data.DataColumn
+        Private columnRES_MPV As Global.System.Data.DataColumn
+        Private columnRES_SERBR As Global.System.Data.DataColumn
+        Private columnRES_GARANCIJA As Global.System.Data.DataColumn
+        Private columnRES_ROK As Global.System.Data.DataColumn
+        Private columnRES_DODATNIOPIS As Global.System.Data.DataColumn
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Event DTReversRowDeleting As DTReversRowChangeEventHandler

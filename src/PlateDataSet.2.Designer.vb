@@ -6,6 +6,35 @@ Partial Public Class PlateDataSet
     
     Partial Public Class MIP1023DataTable
         Inherits Global.System.Data.TypedTableBase(Of MIP1023Row)
+        Private columnID As Global.System.Data.DataColumn
+        Private columnF02_VRSTAISPLATE As Global.System.Data.DataColumn
+        Private columnF03_JMB As Global.System.Data.DataColumn
+        Private columnF04_OPCINA As Global.System.Data.DataColumn
+        Private columnF05_DATUM_ISPLATE As Global.System.Data.DataColumn
+        Private columnF06_SATI As Global.System.Data.DataColumn
+        Private columnF07_BOLOVANJE As Global.System.Data.DataColumn
+        Private columnF08_BRUTO As Global.System.Data.DataColumn
+        Private columnF09_KORISTI As Global.System.Data.DataColumn
+        Private columnF10_UKUPAN_PRIHOD As Global.System.Data.DataColumn
+        Private columnF11_PIO As Global.System.Data.DataColumn
+        Private columnF12_IME_PREZIME As Global.System.Data.DataColumn
+        Private columnF13_ZDR As Global.System.Data.DataColumn
+        Private columnF14_NEZ As Global.System.Data.DataColumn
+        Private columnF15_DOPRINOSI As Global.System.Data.DataColumn
+        Private columnF16_PRIHOD_UMANJEN As Global.System.Data.DataColumn
+        Private columnF17_FAKTOR As Global.System.Data.DataColumn
+        Private columnF18_LICNI_ODBITAK As Global.System.Data.DataColumn
+        Private columnF19_OSNOVICA As Global.System.Data.DataColumn
+        Private columnF20_POREZ As Global.System.Data.DataColumn
+        Private columnF21_SATI_UVECANI As Global.System.Data.DataColumn
+        Private columnF22_STEPEN_UVECANJA As Global.System.Data.DataColumn
+        Private columnF23_SIFRA_RADNOG_MJESTA As Global.System.Data.DataColumn
+        Private columnF24_PIO_UVECANI As Global.System.Data.DataColumn
+        Private columnF25_PIO As Global.System.Data.DataColumn
+        Private columnF26_ZDR As Global.System.Data.DataColumn
+        Private columnF27_NEZ As Global.System.Data.DataColumn
+        Private columnF28_DOD_ZDR As Global.System.Data.DataColumn
+        Private columnBRRAD As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _

@@ -3,6 +3,45 @@ Partial Public Class PlateDataSet
     
     Partial Public Class SpecifikacijaFBiHDataTable
         Inherits Global.System.Data.TypedTableBase(Of SpecifikacijaFBiHRow)
+        Private columnPLZ_ID As Global.System.Data.DataColumn
+        Private columnPIOF_POSTO As Global.System.Data.DataColumn
+        Private columnZDRF_POSTO As Global.System.Data.DataColumn
+        Private columnNEZF_POSTO As Global.System.Data.DataColumn
+        Private columnPIOR_POSTO As Global.System.Data.DataColumn
+        Private columnZDRR_POSTO As Global.System.Data.DataColumn
+        Private columnNEZR_POSTO As Global.System.Data.DataColumn
+        Private columnPOREZ_POSTO As Global.System.Data.DataColumn
+        Private columnPIOF_IZNOS As Global.System.Data.DataColumn
+        Private columnZDRF_IZNOS As Global.System.Data.DataColumn
+        Private columnNEZF_IZNOS As Global.System.Data.DataColumn
+        Private columnPOREZN_IZNOS As Global.System.Data.DataColumn
+        Private columnPOREZV_IZNOS As Global.System.Data.DataColumn
+        Private columnPIOR_IZNOS As Global.System.Data.DataColumn
+        Private columnZDRR_IZNOS As Global.System.Data.DataColumn
+        Private columnNEZR_IZNOS As Global.System.Data.DataColumn
+        Private columnDJER_IZNOS As Global.System.Data.DataColumn
+        Private columnPOR_IZNOS As Global.System.Data.DataColumn
+        Private columnBrojRadnika As Global.System.Data.DataColumn
+        Private columnBRUTO As Global.System.Data.DataColumn
+        Private columnBRUTOY As Global.System.Data.DataColumn
+        Private columnBRUTOX As Global.System.Data.DataColumn
+        Private columnPIO_DOD_POSTO As Global.System.Data.DataColumn
+        Private columnPIO_DOD_IZNOS As Global.System.Data.DataColumn
+        Private columnZDR_DOD_POSTO As Global.System.Data.DataColumn
+        Private columnZDR_DOD_IZNOS As Global.System.Data.DataColumn
+        Private columnVlasnikNaziv As Global.System.Data.DataColumn
+        Private columnVlasnikJMB As Global.System.Data.DataColumn
+        Private columnVlasnikAdresa As Global.System.Data.DataColumn
+        Private columnVlasnikOpcina As Global.System.Data.DataColumn
+        Private columnSATI As Global.System.Data.DataColumn
+        Private columnSATBOLOVANJE As Global.System.Data.DataColumn
+        Private columnDATUMISPLATE As Global.System.Data.DataColumn
+        Private columnDATUMISPLATEKOCKICE As Global.System.Data.DataColumn
+        Private columnF20A_STOPA As Global.System.Data.DataColumn
+        Private columnF20A_IZNOS As Global.System.Data.DataColumn
+        Private columnF21A_STOPA As Global.System.Data.DataColumn
+        Private columnF21A_IZNOS As Global.System.Data.DataColumn
+        Private columnF22A_IZNOS As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
