@@ -1,0 +1,226 @@
+' Stand-in cloud server: what it answers comes from what callers sent. DataSets and tables that an
+' operation receives are kept per company under the operation's family (the name without its verb:
+' Obrazac1450_Snimi, _Load, _Grid and _Brisi are one family); reads give back what was kept, deletes
+' remove it, and a save that returns an id gives the next free one.
+Imports System.IO
+Imports System.Reflection
+
+Public Enum VrstaOperacije
+    Citanje
+    Snimanje
+    Brisanje
+End Enum
+
+Public Class Store
+
+    Private Shared ReadOnly Brisanja As String() = {"Obrisi", "Brisi", "Delete", "Remove", "Izbrisi"}
+    Private Shared ReadOnly Snimanja As String() = {"Snimi", "Save", "Insert", "Update", "Izmjeni", "Dodaj", "Add", "Set", "Upisi", "Kreiraj", "Create", "Spremi"}
+    Private Shared ReadOnly Citanja As String() = {"Get", "Load", "Grid", "Lista", "Populate", "Popis", "Read", "Ucitaj", "Vrati", "Prikazi", "Show", "Daj", "Select"}
+
+    ' company -> family -> kept data
+    Private ReadOnly _podaci As New Dictionary(Of String, Dictionary(Of String, DataSet))(StringComparer.OrdinalIgnoreCase)
+    Private ReadOnly _brojaci As New Dictionary(Of String, Integer)(StringComparer.OrdinalIgnoreCase)
+    Private ReadOnly _zip As MethodInfo
+    Private ReadOnly _lock As New Object()
+
+    Public Sub New(zip As MethodInfo)
+        _zip = zip
+    End Sub
+
+    ''' <summary>Seeds families from DataSet XML files: FOLDER\Family.xml for every company, FOLDER\company\Family.xml for one.</summary>
+    Public Sub Seed(folder As String)
+        For Each f In Directory.GetFiles(folder, "*.xml")
+            Kept("", Path.GetFileNameWithoutExtension(f), True).ReadXml(f, XmlReadMode.Auto)
+        Next
+        For Each d In Directory.GetDirectories(folder)
+            For Each f In Directory.GetFiles(d, "*.xml")
+                Kept(Path.GetFileName(d), Path.GetFileNameWithoutExtension(f), True).ReadXml(f, XmlReadMode.Auto)
+            Next
+        Next
+    End Sub
+
+    Public Shared Function Razlozi(ime As String, ByRef porodica As String) As VrstaOperacije
+        Dim dijelovi = ime.Split("_"c).Where(Function(d) d <> "").ToList()
+        Dim vrsta = VrstaOperacije.Citanje
+        Dim glagol = Function(d As String, lista As String()) lista.Any(Function(g) d.StartsWith(g, StringComparison.OrdinalIgnoreCase) OrElse d.EndsWith(g, StringComparison.OrdinalIgnoreCase))
+        If dijelovi.Count > 1 Then
+            For Each d In dijelovi.ToList()
+                If glagol(d, Brisanja) Then
+                    vrsta = VrstaOperacije.Brisanje : dijelovi.Remove(d) : Exit For
+                ElseIf glagol(d, Snimanja) Then
+                    vrsta = VrstaOperacije.Snimanje : dijelovi.Remove(d) : Exit For
+                ElseIf glagol(d, Citanja) Then
+                    dijelovi.Remove(d) : Exit For
+                End If
+            Next
+            porodica = String.Join("_", dijelovi)
+            Return vrsta
+        End If
+        porodica = ime
+        For Each par In {Tuple.Create(Of String(), VrstaOperacije)(Brisanja, VrstaOperacije.Brisanje), Tuple.Create(Of String(), VrstaOperacije)(Snimanja, VrstaOperacije.Snimanje), Tuple.Create(Of String(), VrstaOperacije)(Citanja, VrstaOperacije.Citanje)}
+            For Each g In par.Item1
+                If ime.Length > g.Length AndAlso ime.StartsWith(g, StringComparison.OrdinalIgnoreCase) Then porodica = ime.Substring(g.Length) : Return par.Item2
+                If ime.Length > g.Length AndAlso ime.EndsWith(g, StringComparison.OrdinalIgnoreCase) Then porodica = ime.Substring(0, ime.Length - g.Length) : Return par.Item2
+            Next
+        Next
+        Return VrstaOperacije.Citanje
+    End Function
+
+    Private Function Kept(firma As String, porodica As String, napravi As Boolean) As DataSet
+        Dim porodice As Dictionary(Of String, DataSet) = Nothing
+        If Not _podaci.TryGetValue(firma, porodice) Then
+            If Not napravi Then Return If(firma = "", Nothing, Kept("", porodica, False))
+            porodice = New Dictionary(Of String, DataSet)(StringComparer.OrdinalIgnoreCase)
+            _podaci.Add(firma, porodice)
+        End If
+        Dim ds As DataSet = Nothing
+        If Not porodice.TryGetValue(porodica, ds) Then
+            If Not napravi Then Return If(firma = "", Nothing, Kept("", porodica, False))
+            ds = New DataSet(porodica)
+            porodice.Add(porodica, ds)
+        End If
+        Return ds
+    End Function
+
+    ''' <summary>Answers one operation: values holds its input by parameter name; the answer holds the Result under "" and the ByRef values by name.</summary>
+    Public Function Obradi(op As Operacija, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        Dim porodica As String = Nothing
+        Dim vrsta = Razlozi(op.Name, porodica)
+        Dim firma = ulaz.Where(Function(p) p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) >= 0 AndAlso TypeOf p.Value Is String).Select(Function(p) CStr(p.Value)).FirstOrDefault()
+        If firma Is Nothing Then firma = ""
+        Dim filteri = ulaz.Where(Function(p) p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) < 0 AndAlso p.Value IsNot Nothing AndAlso (TypeOf p.Value Is String OrElse p.Value.GetType().IsPrimitive OrElse TypeOf p.Value Is Decimal OrElse TypeOf p.Value Is Guid) AndAlso Not {"", "-1", "0"}.Contains(CStr(p.Value))).ToList()
+        Dim izlaz As New Dictionary(Of String, Object)
+        SyncLock _lock
+            Dim noviId As Integer = 0
+            Dim podaci = ulaz.Values.Where(Function(v) TypeOf v Is DataSet OrElse TypeOf v Is DataTable).ToList()
+            If vrsta = VrstaOperacije.Snimanje OrElse podaci.Count > 0 Then
+                Dim kljuc = firma & "|" & porodica
+                Dim ds = Kept(firma, porodica, True)
+                noviId = Math.Max(If(_brojaci.ContainsKey(kljuc), _brojaci(kljuc), 0), NajveciId(ds)) + 1
+                _brojaci(kljuc) = noviId
+                For Each v In podaci
+                    If TypeOf v Is DataSet Then
+                        For Each t As DataTable In CType(v, DataSet).Tables
+                            Spoji(ds, t, noviId)
+                        Next
+                    Else
+                        Spoji(ds, CType(v, DataTable), noviId)
+                    End If
+                Next
+            ElseIf vrsta = VrstaOperacije.Brisanje Then
+                Dim ds = Kept(firma, porodica, False)
+                If ds IsNot Nothing Then
+                    For Each t As DataTable In ds.Tables
+                        For Each r In Odabrani(t, filteri, filteri.Count = 0)
+                            t.Rows.Remove(r)
+                        Next
+                    Next
+                End If
+            End If
+            Dim pogled = NapraviPogled(Kept(firma, porodica, False), porodica, filteri)
+            If op.ReturnType IsNot Nothing Then izlaz("") = Napravi(op.ReturnType, "Result", pogled, vrsta, noviId)
+            For Each p In op.Params.Where(Function(x) x.IsByRef)
+                izlaz(p.Name) = Napravi(p.Type, p.Name, pogled, vrsta, noviId, ulaz(p.Name))
+            Next
+        End SyncLock
+        Return izlaz
+    End Function
+
+    Private Shared Function NajveciId(ds As DataSet) As Integer
+        Dim najveci = 0
+        For Each t As DataTable In ds.Tables
+            If t.Columns.Count = 0 OrElse Not IsNumeric(t.Columns(0).DataType) Then Continue For
+            For Each r As DataRow In t.Rows
+                If r.RowState <> DataRowState.Deleted AndAlso Not IsDBNull(r(0)) Then najveci = Math.Max(najveci, CInt(r(0)))
+            Next
+        Next
+        Return najveci
+    End Function
+
+    Private Shared Function IsNumeric(t As Type) As Boolean
+        Return {GetType(Integer), GetType(Long), GetType(Short), GetType(Decimal)}.Contains(t)
+    End Function
+
+    ''' <summary>Keeps an incoming table: a row whose first column matches a kept row replaces it, others are added; an empty numeric key gets the new id.</summary>
+    Private Shared Sub Spoji(ds As DataSet, ulaz As DataTable, noviId As Integer)
+        Dim t = ds.Tables(ulaz.TableName)
+        If t Is Nothing Then
+            t = ulaz.Clone()
+            t.PrimaryKey = Nothing
+            For Each c As DataColumn In t.Columns
+                c.AutoIncrement = False
+                c.ReadOnly = False
+            Next
+            ds.Tables.Add(t)
+        End If
+        For Each r As DataRow In ulaz.Rows
+            If r.RowState = DataRowState.Deleted Then Continue For
+            Dim kljuc = If(ulaz.Columns.Count > 0, r(0), Nothing)
+            If ulaz.Columns.Count > 0 AndAlso IsNumeric(ulaz.Columns(0).DataType) AndAlso (IsDBNull(kljuc) OrElse CLng(kljuc) <= 0) Then kljuc = noviId
+            Dim postojeci = If(IsDBNull(kljuc) OrElse kljuc Is Nothing, Nothing, t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Object.Equals(x(0), kljuc) OrElse CStr(x(0)) = CStr(kljuc)))
+            Dim novi = If(postojeci, t.NewRow())
+            For Each c As DataColumn In ulaz.Columns
+                If t.Columns.Contains(c.ColumnName) Then novi(c.ColumnName) = r(c)
+            Next
+            If ulaz.Columns.Count > 0 AndAlso Not IsDBNull(kljuc) Then novi(0) = kljuc
+            If postojeci Is Nothing Then t.Rows.Add(novi)
+        Next
+        t.AcceptChanges()
+    End Sub
+
+    Private Shared Function Odabrani(t As DataTable, filteri As List(Of KeyValuePair(Of String, Object)), svi As Boolean) As List(Of DataRow)
+        Dim vazeci = filteri.Where(Function(f) t.Columns.Contains(f.Key)).ToList()
+        If vazeci.Count = 0 Then Return If(svi, t.Rows.Cast(Of DataRow)().ToList(), New List(Of DataRow))
+        Return t.Rows.Cast(Of DataRow)().Where(Function(r) vazeci.All(Function(f) String.Equals(CStr(If(IsDBNull(r(f.Key)), "", r(f.Key))), CStr(f.Value), StringComparison.OrdinalIgnoreCase))).ToList()
+    End Function
+
+    ''' <summary>A copy of the kept data with the rows that the read's filters name; at least one table, since callers index Tables(0).</summary>
+    Private Shared Function NapraviPogled(ds As DataSet, porodica As String, filteri As List(Of KeyValuePair(Of String, Object))) As DataSet
+        Dim kopija As New DataSet(If(ds Is Nothing, porodica, ds.DataSetName))
+        If ds IsNot Nothing Then
+            For Each t As DataTable In ds.Tables
+                Dim nova = t.Clone()
+                For Each r In Odabrani(t, filteri, True)
+                    nova.ImportRow(r)
+                Next
+                kopija.Tables.Add(nova)
+            Next
+        End If
+        If kopija.Tables.Count = 0 Then kopija.Tables.Add(New DataTable(porodica))
+        Return kopija
+    End Function
+
+    Private Function Napravi(t As Type, ime As String, pogled As DataSet, vrsta As VrstaOperacije, noviId As Integer, Optional poslano As Object = Nothing) As Object
+        If t Is GetType(String) Then
+            ' ByRef messages stay empty on success; other ByRef strings keep what the caller sent.
+            If ime = "Result" OrElse ime.IndexOf("mess", StringComparison.OrdinalIgnoreCase) >= 0 OrElse ime.IndexOf("msg", StringComparison.OrdinalIgnoreCase) >= 0 OrElse ime.IndexOf("poruk", StringComparison.OrdinalIgnoreCase) >= 0 OrElse ime.IndexOf("gresk", StringComparison.OrdinalIgnoreCase) >= 0 OrElse ime.IndexOf("err", StringComparison.OrdinalIgnoreCase) >= 0 Then Return ""
+            Return If(poslano, "")
+        End If
+        If t Is GetType(DataSet) OrElse t.IsSubclassOf(GetType(DataSet)) Then
+            If t Is GetType(DataSet) Then Return pogled
+            Dim typed = CType(Activator.CreateInstance(t), DataSet)
+            typed.Merge(pogled, False, MissingSchemaAction.Ignore)
+            Return typed
+        End If
+        If t Is GetType(DataTable) Then Return pogled.Tables(0)
+        If t Is GetType(Byte()) Then Return If(_zip Is Nothing, New Byte() {}, CType(_zip.Invoke(Nothing, {pogled}), Byte()))
+        If t Is GetType(Boolean) Then Return True
+        If t Is GetType(Date) Then Return Date.Now
+        If {GetType(Integer), GetType(Long), GetType(Short), GetType(Decimal), GetType(Double), GetType(Single), GetType(Byte)}.Contains(t) Then
+            Return Convert.ChangeType(If(vrsta = VrstaOperacije.Snimanje, noviId, pogled.Tables(0).Rows.Count), t)
+        End If
+        If t.IsEnum Then Return [Enum].ToObject(t, 0)
+        If t.IsArray Then Return Array.CreateInstance(t.GetElementType(), 0)
+        If JeMessageContract(t) Then
+            Dim o = Activator.CreateInstance(t)
+            For Each c In Clanovi(t)
+                Postavi(c.Item5, o, Napravi(c.Item3, c.Item1, pogled, vrsta, noviId))
+            Next
+            Return o
+        End If
+        If t.IsValueType Then Return Activator.CreateInstance(t)
+        If t.GetConstructor(Type.EmptyTypes) IsNot Nothing Then Return Activator.CreateInstance(t)
+        Return Nothing
+    End Function
+
+End Class
