@@ -2,6 +2,12 @@
 Namespace DevExpress.XtraReports.UI.PivotGrid
 
     Public Class XRPivotGridField
+        Inherits Component
+        Public Property Name As String
+        Public Property FieldName As String
+        Public Property AreaIndex As Integer
+        Public Property Area As DevExpress.XtraPivotGrid.PivotArea
+        Public Property AllowedAreas As DevExpress.XtraPivotGrid.PivotGridAllowedAreas
     End Class
 
 End Namespace
