@@ -30,38 +30,151 @@ Namespace DevExpress.XtraEditors.Controls
 
     Public Class ButtonPressedEventArgs
         Inherits EventArgs
+
+        Public Sub New(button As EditorButton)
+            Me.Button = button
+        End Sub
+
+        Public ReadOnly Property Button As EditorButton
     End Class
+
+    Public Delegate Sub ButtonPressedEventHandler(sender As Object, e As ButtonPressedEventArgs)
 
     Public Class ChangingEventArgs
-        Inherits EventArgs
+        Inherits CancelEventArgs
+
+        Public Sub New(oldValue As Object, newValue As Object)
+            Me.OldValue = oldValue
+            Me.NewValue = newValue
+        End Sub
+
+        Public ReadOnly Property OldValue As Object
+        Public ReadOnly Property NewValue As Object
     End Class
 
+    Public Delegate Sub ChangingEventHandler(sender As Object, e As ChangingEventArgs)
+
     Public Enum CheckStyles
+        [Standard]
         [Radio]
         [UserDefined]
     End Enum
 
     Public Class CheckedListBoxItem
+        Public Property Value As Object
+        Public Property Description As String
+        Public Property CheckState As CheckState
+        Public Property Enabled As Boolean = True
+
+        Public Overrides Function ToString() As String
+            Return If(String.IsNullOrEmpty(Description), If(Value Is Nothing, "", Value.ToString()), Description)
+        End Function
     End Class
 
     Public Enum EditValueChangedFiringMode
         [Default]
     End Enum
 
+    ' A button of a button editor; the stand-in editors do not draw their buttons.
     Public Class EditorButton
+        Public Sub New()
+        End Sub
+
+        Public Sub New(kind As ButtonPredefines)
+            Me.Kind = kind
+        End Sub
+
+        Public Sub New(kind As ButtonPredefines, caption As String, width As Integer, enabled As Boolean, visible As Boolean, isLeft As Boolean,
+                       imageLocation As ImageLocation, image As Image, shortcut As DevExpress.Utils.KeyShortcut,
+                       appearance As DevExpress.Utils.AppearanceObject, appearanceHovered As DevExpress.Utils.AppearanceObject,
+                       appearancePressed As DevExpress.Utils.AppearanceObject, appearanceDisabled As DevExpress.Utils.AppearanceObject,
+                       toolTip As String, tag As Object, superTip As DevExpress.Utils.SuperToolTip, enableImageTransparency As Boolean)
+            Me.Kind = kind
+        End Sub
+
+        Public Property Kind As ButtonPredefines
     End Class
 
     Public Class ImageComboBoxItem
+        Public Sub New()
+        End Sub
+
+        Public Sub New(description As String, value As Object, imageIndex As Integer)
+            Me.Description = description
+            Me.Value = value
+            Me.ImageIndex = imageIndex
+        End Sub
+
+        Public Property Description As String
+        Public Property Value As Object
+        Public Property ImageIndex As Integer = -1
+
+        Public Overrides Function ToString() As String
+            Return Description
+        End Function
     End Class
 
     Public Class LookUpColumnInfo
+        Public Sub New()
+        End Sub
+
+        Public Sub New(fieldName As String, caption As String)
+            Me.FieldName = fieldName
+            Me.Caption = caption
+        End Sub
+
+        Public Sub New(fieldName As String, caption As String, width As Integer)
+            Me.New(fieldName, caption)
+            Me.Width = width
+        End Sub
+
+        Public Sub New(fieldName As String, caption As String, width As Integer, formatType As DevExpress.Utils.FormatType, formatString As String,
+                       visible As Boolean, alignment As DevExpress.Utils.HorzAlignment, sortOrder As DevExpress.Data.ColumnSortOrder)
+            Me.New(fieldName, caption, width)
+            Me.FormatType = formatType
+            Me.FormatString = formatString
+            Me.Alignment = alignment
+        End Sub
+
+        Public Sub New(fieldName As String, caption As String, width As Integer, formatType As DevExpress.Utils.FormatType, formatString As String,
+                       visible As Boolean, alignment As DevExpress.Utils.HorzAlignment, sortOrder As DevExpress.Data.ColumnSortOrder,
+                       allowSort As DevExpress.Utils.DefaultBoolean)
+            Me.New(fieldName, caption, width, formatType, formatString, visible, alignment, sortOrder)
+        End Sub
+
+        Public Property FieldName As String
+        Public Property Caption As String
+        Public Property Width As Integer
+        Public Property Alignment As DevExpress.Utils.HorzAlignment
+        Public Property FormatString As String
+        Public Property FormatType As DevExpress.Utils.FormatType
+    End Class
+
+    Public Class LookUpColumnInfoCollection
+        Inherits System.Collections.ObjectModel.Collection(Of LookUpColumnInfo)
+
+        Public Sub AddRange(columns As LookUpColumnInfo())
+            For Each c In columns
+                Add(c)
+            Next
+        End Sub
     End Class
 
     Public Class OpenLinkEventArgs
         Inherits EventArgs
+
+        Public Sub New(link As Object)
+            EditValue = link
+        End Sub
+
+        Public Property EditValue As Object
+        Public Property Handled As Boolean
     End Class
 
+    Public Delegate Sub OpenLinkEventHandler(sender As Object, e As OpenLinkEventArgs)
+
     Public Enum PictureSizeMode
+        [Clip]
         [Squeeze]
         [Zoom]
         [StretchVertical]
@@ -77,6 +190,17 @@ Namespace DevExpress.XtraEditors.Controls
     End Enum
 
     Public Class RadioGroupItem
+        Public Sub New()
+        End Sub
+
+        Public Sub New(value As Object, description As String)
+            Me.Value = value
+            Me.Description = description
+        End Sub
+
+        Public Property Value As Object
+        Public Property Description As String
+        Public Property Enabled As Boolean = True
     End Class
 
     Public Enum ResizeMode
@@ -98,7 +222,16 @@ Namespace DevExpress.XtraEditors.Controls
 
     Public Class SpinEventArgs
         Inherits EventArgs
+
+        Public Sub New(isSpinUp As Boolean)
+            Me.IsSpinUp = isSpinUp
+        End Sub
+
+        Public ReadOnly Property IsSpinUp As Boolean
+        Public Property Handled As Boolean
     End Class
+
+    Public Delegate Sub SpinEventHandler(sender As Object, e As SpinEventArgs)
 
     Public Enum TextEditStyles
         [Standard]

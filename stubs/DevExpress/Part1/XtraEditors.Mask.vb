@@ -6,4 +6,26 @@ Namespace DevExpress.XtraEditors.Mask
         [Numeric]
     End Enum
 
+    ' The input mask of a text editor: Numeric lets only a number be typed.
+    Public Class MaskProperties
+        Public Property MaskType As MaskType
+        Public Property EditMask As String = ""
+        Public Property ShowPlaceHolders As Boolean = True
+        Public Property UseMaskAsDisplayFormat As Boolean
+        Public Property BeepOnError As Boolean
+    End Class
+
+    Public Class MaskSettings
+        Private ReadOnly _mask As MaskProperties
+
+        Friend Sub New(mask As MaskProperties)
+            _mask = mask
+        End Sub
+
+        ' Sets one setting by name; "mask" is the edit mask.
+        Public Sub [Set](name As String, value As String)
+            If String.Equals(name, "mask", StringComparison.OrdinalIgnoreCase) Then _mask.EditMask = value
+        End Sub
+    End Class
+
 End Namespace
