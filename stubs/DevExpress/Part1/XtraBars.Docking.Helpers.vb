@@ -2,6 +2,7 @@
 Namespace DevExpress.XtraBars.Docking.Helpers
 
     Public Enum HidePanelsImmediatelyMode
+        [Never]
         [ByMouse]
     End Enum
 

@@ -2,6 +2,7 @@
 Namespace DevExpress.XtraLayout.Utils
 
     Public Enum LayoutType
+        [Vertical]
         [Horizontal]
     End Enum
 
@@ -11,6 +12,17 @@ Namespace DevExpress.XtraLayout.Utils
     End Enum
 
     Public Class Padding
+        Public Sub New(left As Integer, right As Integer, top As Integer, bottom As Integer)
+            Me.Left = left
+            Me.Right = right
+            Me.Top = top
+            Me.Bottom = bottom
+        End Sub
+
+        Public ReadOnly Property Left As Integer
+        Public ReadOnly Property Right As Integer
+        Public ReadOnly Property Top As Integer
+        Public ReadOnly Property Bottom As Integer
     End Class
 
 End Namespace

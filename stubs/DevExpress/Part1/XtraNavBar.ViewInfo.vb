@@ -2,6 +2,11 @@
 Namespace DevExpress.XtraNavBar.ViewInfo
 
     Public Class StandardSkinNavigationPaneViewInfoRegistrator
+        Public Sub New(skinName As String)
+            Me.SkinName = skinName
+        End Sub
+
+        Public ReadOnly Property SkinName As String
     End Class
 
 End Namespace
