@@ -176,10 +176,10 @@ Namespace DevExpress.XtraBars.Ribbon
             _manager.SetPopupContextMenu(control, menu)
         End Sub
 
-        Private Sub BeginInit() Implements ISupportInitialize.BeginInit
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 
-        Private Sub EndInit() Implements ISupportInitialize.EndInit
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
             MyBase.Items.Clear()
             Dim app = ApplicationButtonDropDownControl
             If app IsNot Nothing AndAlso app.ItemLinks.Count > 0 AndAlso ShowApplicationButton <> DefaultBoolean.False Then

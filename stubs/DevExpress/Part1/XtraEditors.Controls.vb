@@ -190,17 +190,39 @@ Namespace DevExpress.XtraEditors.Controls
     End Enum
 
     Public Class RadioGroupItem
+        Private _description As String
+        Private _enabled As Boolean = True
+        Friend Changed As Action
+
         Public Sub New()
         End Sub
 
         Public Sub New(value As Object, description As String)
             Me.Value = value
-            Me.Description = description
+            _description = description
         End Sub
 
         Public Property Value As Object
+
         Public Property Description As String
-        Public Property Enabled As Boolean = True
+            Get
+                Return _description
+            End Get
+            Set(value As String)
+                _description = value
+                If Changed IsNot Nothing Then Changed()
+            End Set
+        End Property
+
+        Public Property Enabled As Boolean
+            Get
+                Return _enabled
+            End Get
+            Set(value As Boolean)
+                _enabled = value
+                If Changed IsNot Nothing Then Changed()
+            End Set
+        End Property
     End Class
 
     Public Enum ResizeMode

@@ -449,6 +449,7 @@ Namespace DevExpress.XtraEditors.Repository
 
         Protected Overrides Sub InsertItem(index As Integer, item As RadioGroupItem)
             MyBase.InsertItem(index, item)
+            item.Changed = Changed
             If Changed IsNot Nothing Then Changed()
         End Sub
 

@@ -1436,6 +1436,7 @@ Namespace DevExpress.XtraEditors
 
         ' Shows the row of EditValue (none when it is not in the list).
         Private Sub SelectValue()
+            FillItems(False)
             Syncing = True
             Try
                 Dim index = -1
@@ -1465,48 +1466,37 @@ Namespace DevExpress.XtraEditors
             RaiseEditValueChanged()
         End Sub
 
-        Protected Overrides Sub OnBindingContextChanged(e As EventArgs)
+        ' The rows are put in the list as they are (no binding), shown by DisplayMember.
+        Private Sub FillItems(force As Boolean)
+            Dim rows = LookUpProperties.Rows()
+            Dim n = If(rows Is Nothing, 0, rows.Count)
+            If Not force AndAlso Items.Count = n Then Return
             Syncing = True
             Try
-                MyBase.OnBindingContextChanged(e)
+                BeginUpdate()
+                Items.Clear()
+                If rows IsNot Nothing Then
+                    For Each r In rows
+                        Items.Add(r)
+                    Next
+                End If
+                EndUpdate()
             Finally
                 Syncing = False
             End Try
-            SelectValue()
         End Sub
 
-        Protected Overrides Sub OnHandleCreated(e As EventArgs)
-            Syncing = True
-            Try
-                MyBase.OnHandleCreated(e)
-            Finally
-                Syncing = False
-            End Try
+        Protected Overrides Sub OnDropDown(e As EventArgs)
+            FillItems(True)
             SelectValue()
+            MyBase.OnDropDown(e)
         End Sub
 
         Friend Overrides Sub PropertiesChanged()
             MyBase.PropertiesChanged()
             DropDownStyle = ComboBoxStyle.DropDownList
-            Dim p = LookUpProperties
-            Dim source = If(p.DataSource, Nothing)
-            Syncing = True
-            Try
-                If MyBase.DataSource IsNot source Then
-                    MyBase.DataSource = Nothing
-                    Items.Clear()
-                    If source IsNot Nothing Then
-                        MyBase.DisplayMember = p.DisplayMember
-                        MyBase.ValueMember = ""
-                        MyBase.DataSource = source
-                    End If
-                ElseIf MyBase.DisplayMember <> p.DisplayMember Then
-                    MyBase.DisplayMember = p.DisplayMember
-                End If
-            Catch ex As ArgumentException
-            Finally
-                Syncing = False
-            End Try
+            If DisplayMember <> LookUpProperties.DisplayMember Then DisplayMember = LookUpProperties.DisplayMember
+            FillItems(True)
             SelectValue()
         End Sub
     End Class
