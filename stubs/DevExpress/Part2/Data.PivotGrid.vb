@@ -2,8 +2,8 @@
 Namespace DevExpress.Data.PivotGrid
 
     Public Enum PivotSummaryType
-        [Custom]
         [Sum]
+        [Custom]
         [Max]
         [Count]
     End Enum
