@@ -125,6 +125,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private _editor As ActiveEditorInfo
         Private _customizationForm As Form
         Private _footer As Panel
+        Private _userAction As Boolean
         Friend SortLock As Integer
 
         Public ReadOnly Property OptionsLayout As New ColumnViewOptionsLayout
@@ -967,7 +968,12 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler h.ColumnWidthChanged, AddressOf Host_ColumnWidthChanged
             AddHandler h.CellFormatting, AddressOf Host_CellFormatting
             AddHandler h.CellPainting, AddressOf Host_CellPainting
-            AddHandler h.MouseDown, Sub(s, e) RaiseEvent MouseDown(Me, e)
+            AddHandler h.MouseDown, Sub(s, e)
+                                        _userAction = True
+                                        RaiseEvent MouseDown(Me, e)
+                                    End Sub
+            AddHandler h.MouseUp, Sub(s, e) _userAction = False
+            AddHandler h.KeyUp, Sub(s, e) _userAction = False
             AddHandler h.MouseMove, Sub(s, e) RaiseEvent MouseMove(Me, e)
             AddHandler h.EditingControlShowing, Sub(s, e) RaiseEvent ShownEditor(Me, EventArgs.Empty)
             AddHandler h.DataError, Sub(s, e) e.ThrowException = False
@@ -981,6 +987,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         Friend Overrides Sub OnHostKeyDown(e As KeyEventArgs)
+            _userAction = True
             RaiseEvent KeyDown(Me, e)
         End Sub
 
@@ -1161,6 +1168,11 @@ Namespace DevExpress.XtraGrid.Views.Base
             If h Is Nothing OrElse h.CurrentCell Is Nothing Then Return
             Dim handle = HandleOfHostRow(h.CurrentCell.RowIndex)
             If handle = _focused Then Return
+            ' the grid moves onto the filter row by itself when shown; only a person's click or key takes focus there
+            If handle = GridControl.AutoFilterRowHandle AndAlso Not _userAction Then
+                If _focused >= 0 Then PushFocusToHost()
+                Return
+            End If
             EnsureRows()
             SetFocus(handle, False)
         End Sub
