@@ -40,7 +40,7 @@ Partial Public Class FaktureForm
     Private Sub KreirajKopijuDokumenta(ByVal jeLiStorno As Boolean)
         ' Nothing happens without a focused header or when offline.
         If GVZag.FocusedRowHandle < 0 Then Exit Sub
-        If gOnlineOffLine = OperationsOffLine.Offline Then Exit Sub
+        If gOnlineOffLine = OnlineOffLine.OffLine Then Exit Sub
 
         Dim pZagID As Integer = 0
         Dim oldSign As Decimal = 0
@@ -469,7 +469,7 @@ Partial Public Class FaktureForm
 
     Private Sub KontrolaRaspolozivostiArtikla()
 
-        If gOnlineOffLine <> OperationsOffLine.Online Then
+        If gOnlineOffLine <> OnlineOffLine.OnLine Then
             OpcijaNijeDostupnaUOffLine()
             Exit Sub
         End If
@@ -577,7 +577,7 @@ Partial Public Class FaktureForm
 
         Dim sUnion As String = ""
 
-        If gOnlineOffLine = OperationsOffLine.Online Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
 
             Dim ZagID As Integer
             Dim ret As String = ""
@@ -603,7 +603,7 @@ Partial Public Class FaktureForm
 
         Dim sUnion As String = ""
 
-        If gOnlineOffLine = OperationsOffLine.Online Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
 
             Dim ZagID As Integer
             Dim ret As String = ""
@@ -633,7 +633,7 @@ Partial Public Class FaktureForm
 
         Dim sUnion As String = ""
 
-        If gOnlineOffLine = OperationsOffLine.Online Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
 
             Dim ZagID As Integer
             Dim ret As String = ""

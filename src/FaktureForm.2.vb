@@ -61,7 +61,7 @@ Partial Public Class FaktureForm
 
 	Private Sub FaktureForm_Load(sender As System.Object, e As System.EventArgs)
 		isLoading = True
-		If gOnlineOffLine = OfflineData.Off Then
+		If gOnlineOffLine = OnlineOffLine.OffLine Then
 			Try
 				' Errors are swallowed, so a missing or unreadable offline cache does not stop the
 				' form from opening.

@@ -368,7 +368,7 @@ Partial Public Class KalkulacijeForm
     End Sub
     Private Sub cm_ProvjeraPomocneEvidencije_Click(sender As Object, e As EventArgs) Handles cm_ProvjeraPomocneEvidencije.Click
         ' Needs online mode. Offline it only reports that the option is unavailable.
-        If (gOnlineOffLine = PostavkeOnlineOffLine.Online) Then
+        If (gOnlineOffLine = OnlineOffLine.OnLine) Then
             Dim frm As New ProvjeraPomEvidencijeForm() With {.MdiParent = Me.MdiParent, .myZagID = GVZag.GetFocusedRowCellValue(colRMZ_ID)}
             frm.Show()
         Else
@@ -385,7 +385,7 @@ Partial Public Class KalkulacijeForm
         RasporedNenarucenihKolicinaPrijenosnice()
     End Sub
     Private Sub cm_PretvoriUEvidencijuCT_Click(sender As Object, e As EventArgs) Handles cm_PretvoriUEvidencijuCT.Click
-        If (gOnlineOffLine = PostavkeOnlineOffLine.Online) Then
+        If (gOnlineOffLine = OnlineOffLine.OnLine) Then
             ' This check runs only in online mode. The form is disposed as soon as its modal
             ' dialog closes.
             If GVZag.FocusedRowHandle = Int32.MinValue Or GVZag.FocusedRowHandle = -2147483646 Then Exit Sub

@@ -26,7 +26,7 @@ Partial Public Class MainForm
 
         ' The module needs the server. The global status is read at click time. When offline, a
         ' notice is shown instead of the form.
-        If gOnlineOffLine = OpcijeWebServisa.OnLine Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             ' The busy cursor goes on before the form is constructed, so it is already visible
             ' while the form is built and loaded.
             SetHourGlass(True)
@@ -44,7 +44,7 @@ Partial Public Class MainForm
     ''' </summary>
     Private Sub ALMalCardVrste_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALMalBonitetniPeriodi.ItemClick
 
-        If gOnlineOffLine = OpcijeWebServisa.OnLine Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim frm As New MALBonitetniPeriodi
             frm.MdiParent = Me
             frm.Show()
@@ -56,7 +56,7 @@ Partial Public Class MainForm
 
     Private Sub ALMalCardAkcije_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALMalCardAkcije.ItemClick
 
-        If gOnlineOffLine = OpcijeWebServisa.OnLine Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim frm As New MALSpecijaleAkcije
             frm.MdiParent = Me
             frm.Show()
@@ -68,7 +68,7 @@ Partial Public Class MainForm
 
     Private Sub ALAVR_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALAVR.ItemClick
 
-        If gOnlineOffLine = OpcijeWebServisa.OnLine Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim VezaSaLinijom As New ALAVRManagerForm
             VezaSaLinijom.MdiParent = Me
@@ -81,7 +81,7 @@ Partial Public Class MainForm
 
     Private Sub ALUgovoriTemplate_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALUgovoriTemplate.ItemClick
 
-        If gOnlineOffLine = OpcijeWebServisa.OnLine Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim frm As New UgovoriTemplateForm
             frm.MdiParent = Me
@@ -94,7 +94,7 @@ Partial Public Class MainForm
 
     Private Sub ALLFisalizacija_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALLFisalizacija.ItemClick
 
-        If gOnlineOffLine = OpcijeWebServisa.OnLine Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim frm As New FiskalizacijaForm
             frm.MdiParent = Me
@@ -107,7 +107,7 @@ Partial Public Class MainForm
 
     Private Sub ALL_Cloud_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALL_CloudCallCentar.ItemClick
 
-        If gOnlineOffLine = OpcijeWebServisa.OnLine Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim frm As New CallCentarForm
             frm.MdiParent = Me
@@ -120,7 +120,7 @@ Partial Public Class MainForm
 
     Private Sub ALKontole_UprisjecenjeNC_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALKontole_UprisjecenjeNC.ItemClick
 
-        If gOnlineOffLine = OpcijeWebServisa.OnLine Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim frm As New UprosjecenjeNC
             frm.MdiParent = Me
@@ -133,7 +133,7 @@ Partial Public Class MainForm
 
     Private Sub ALKontole_UplateMP_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALKontole_UplateMP.ItemClick
 
-        If gOnlineOffLine = OpcijeWebServisa.OnLine Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim frm As New FaktureNPForm
             frm.MdiParent = Me
@@ -184,7 +184,7 @@ Partial Public Class MainForm
 
     Private Sub ALKontroleRM_GK_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALKontroleRM_GK.ItemClick
 
-        If gOnlineOffLine = OpcijeWebServisa.OnLine Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim frm As New AL_KontrolaRMGK
             frm.MdiParent = Me
@@ -197,7 +197,7 @@ Partial Public Class MainForm
 
     Private Sub ALKontrola_Robno_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALKontrola_Robno.ItemClick
 
-        If gOnlineOffLine = OpcijeWebServisa.OnLine Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim frm As New RMKontrolaRobnoForm
             frm.MdiParent = Me
@@ -210,7 +210,7 @@ Partial Public Class MainForm
 
     Private Sub ALKontole_Cijene_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALKontole_Cijene.ItemClick
 
-        If gOnlineOffLine = OpcijeWebServisa.OnLine Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim frm As New ALKontrolaCijenaForm
             frm.MdiParent = Me
@@ -257,7 +257,7 @@ Partial Public Class MainForm
 
     Private Sub ALKontole_FaktPred_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALKontole_FaktPred.ItemClick
 
-        If gOnlineOffLine = OpcijeWebServisa.OnLine Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim frm As New FakturePredacuniKontrola
             frm.MdiParent = Me
@@ -270,7 +270,7 @@ Partial Public Class MainForm
 
     Private Sub btnALUlazZadruge_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnALUlazZadruge.ItemClick
 
-        If gOnlineOffLine = OpcijeWebServisa.OnLine Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             ' One form serves both cooperative commands. This command passes 0, and
             ' btnALIzlazZadruge passes 1.
@@ -285,7 +285,7 @@ Partial Public Class MainForm
 
     Private Sub btnALIzlazZadruge_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnALIzlazZadruge.ItemClick
 
-        If gOnlineOffLine = OpcijeWebServisa.OnLine Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim frm As New ZadrugeForm(1)
             frm.MdiParent = Me
@@ -298,7 +298,7 @@ Partial Public Class MainForm
 
     Private Sub ALQuaremexImport_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALQuaremexImport.ItemClick
 
-        If gOnlineOffLine = OpcijeWebServisa.OnLine Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim frm As New ALQuaremexImportForm
             frm.MdiParent = Me
@@ -311,7 +311,7 @@ Partial Public Class MainForm
 
     Private Sub ALZZOIRmport_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
 
-        If gOnlineOffLine = OpcijeWebServisa.OnLine Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             ' Reuses the Quaremex import form. isZENDELOR is set before Show so the value is already
             ' in place when the form first displays.
@@ -331,7 +331,7 @@ Partial Public Class MainForm
 
     Private Sub realUgovori_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles realUgovori.ItemClick
 
-        If gOnlineOffLine = OpcijeWebServisa.OnLine Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim frm As New RealUgovoriForm
             frm.myPosiljalac = ""
@@ -508,7 +508,7 @@ Partial Public Class MainForm
 
     Private Sub realUskladjivanje_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles realUskladjivanje.ItemClick
 
-        If gOnlineOffLine = OpcijeWebServisa.OnLine Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim frm As New RealUskladjivanjeFrom
             frm.MdiParent = Me
@@ -669,7 +669,7 @@ Partial Public Class MainForm
         ' Reset svih profila: Sve fajlove u My Documents i tabelu u bazi
         ShowYesNo(LR(1301, -1), LR(1811, -1), "lorneTra EDI", False)
         ' Only an explicit No cancels. Any other value left in gYesNo lets the reset go ahead.
-        If gYesNo = LDialogResult.No Then Exit Sub
+        If gYesNo = ENUM_YES_NO.NO Then Exit Sub
 
         'resetuj fajlove
         Dim MojFolder As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & System.IO.Path.DirectorySeparatorChar

@@ -20,7 +20,7 @@ Partial Public Class MainForm
     ''' so a property assigned after Show is not in place during Load.
     ''' </summary>
     Private Sub btnExportPeldaNia_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnExportPeldaNia.ItemClick
-        ' This compares with the literal 1, while the handlers further down test VrstaRada.Online.
+        ' This compares with the literal 1, while the handlers further down test OnlineOffLine.OnLine.
         ' Offline, no window is built and only the notice is shown.
         If gOnlineOffLine = 1 Then
             ' The wait cursor goes on before the constructor runs, so it covers the window's
@@ -75,7 +75,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub GKBrutoBilans_ItemClick(sender As Object, e As ItemClickEventArgs) Handles GKBrutoBilans.ItemClick
-        If gOnlineOffLine = VrstaRada.Online Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim myform As GKBrutoBilansForm
             myform = New GKBrutoBilansForm
@@ -300,7 +300,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub SSInvetura_ItemClick(sender As Object, e As ItemClickEventArgs) Handles SSInvetura.ItemClick
-        If gOnlineOffLine = VrstaRada.Online Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             ' SSInventura is used through its class name, which in Visual Basic means the form's
             ' default instance. While it is open, repeated clicks reuse that one window. After it
@@ -313,7 +313,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub SSReversi_ItemClick(sender As Object, e As ItemClickEventArgs) Handles SSReversi.ItemClick
-        If gOnlineOffLine = VrstaRada.Online Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             ' ReversiSitniForm is the default instance and is shared with SIReversi, which writes
             ' 6 instead of 5. A click on either button while it is open sets MyPosiljalac on the
@@ -327,7 +327,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnSSNalozi_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnSSNalozi.ItemClick
-        If gOnlineOffLine = VrstaRada.Online Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim myform As GK_SS_UpitnaNalozi
             myform = New GK_SS_UpitnaNalozi
@@ -340,7 +340,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnSSBrzaKartica_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnSSBrzaKartica.ItemClick
-        If gOnlineOffLine = VrstaRada.Online Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim myform As GKBrzaKarticaForm
             myform = New GKBrzaKarticaForm
@@ -353,7 +353,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnSSKartice_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnSSKartice.ItemClick
-        If gOnlineOffLine = VrstaRada.Online Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim myform As GKUpitnaSaldoKonta
             myform = New GKUpitnaSaldoKonta
@@ -366,7 +366,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnSSPlocice_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnSSPlocice.ItemClick
-        If gOnlineOffLine = VrstaRada.Online Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim myform As SSUpitnaPlocice
             myform = New SSUpitnaPlocice
@@ -379,7 +379,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnSSPopisi_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnSSPopisi.ItemClick
-        If gOnlineOffLine = VrstaRada.Online Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim myform As SSUpitnaPopisiForm
             myform = New SSUpitnaPopisiForm
@@ -392,7 +392,7 @@ Partial Public Class MainForm
 
 
     Private Sub btnSSRekapitulacija_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnSSRekapitulacija.ItemClick
-        If gOnlineOffLine = VrstaRada.Online Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim myform As UpitnaDatumiForm
             myform = New UpitnaDatumiForm
@@ -407,7 +407,7 @@ Partial Public Class MainForm
 
 
     Private Sub btnSSPocetnoStanje_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnSSPocetnoStanje.ItemClick
-        If gOnlineOffLine = VrstaRada.Online Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim myReport As GKNaloziReport
             SetHourGlass(True)
             myReport = New GKNaloziReport(gUserGodina, -5)
@@ -421,7 +421,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnSSPovrat_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnSSPovrat.ItemClick
-        If gOnlineOffLine = VrstaRada.Online Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             ' GKPovratNalogaForm is used through its default instance here, so repeated clicks
             ' reuse one window. btnPovratUlazneFakture and btnFUPovrat build a new
@@ -450,7 +450,7 @@ Partial Public Class MainForm
     ''' the ReversiSitniForm default instance with SSReversi.
     ''' </summary>
     Private Sub SIReversi_ItemClick(sender As Object, e As ItemClickEventArgs)
-        If gOnlineOffLine = VrstaRada.Online Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             ReversiSitniForm.MdiParent = Me
             ReversiSitniForm.MyPosiljalac = 6
@@ -461,7 +461,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub gkKIF_ItemClick(sender As Object, e As ItemClickEventArgs) Handles gkKIF.ItemClick
-        If gOnlineOffLine = VrstaRada.Online Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim myform As New GKKUFKIFForm
             myform.MdiParent = Me
@@ -475,7 +475,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub gkKUF_ItemClick(sender As Object, e As ItemClickEventArgs) Handles gkKUF.ItemClick
-        If gOnlineOffLine = VrstaRada.Online Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim myform As New GKKUFKIFForm
             myform.MdiParent = Me
@@ -487,7 +487,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub gkPDVPrijava_ItemClick(sender As Object, e As ItemClickEventArgs) Handles gkPDVPrijava.ItemClick
-        If gOnlineOffLine = VrstaRada.Online Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim myform As GKBrutoBilansForm
             myform = New GKBrutoBilansForm
@@ -505,7 +505,7 @@ Partial Public Class MainForm
     ''' This handler has no Handles clause, so it runs only if attached with AddHandler.
     ''' </summary>
     Private Sub gkElektroKUFKIF_ItemClick(sender As Object, e As ItemClickEventArgs)
-        If gOnlineOffLine = VrstaRada.Online Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim myform As New GKElektroKUFKIF
             myform.MdiParent = Me
@@ -517,7 +517,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnUlazneFakture_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnUlazneFakture.ItemClick
-        If gOnlineOffLine = VrstaRada.Online Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim myform As UlazneFaktureForm
             myform = New UlazneFaktureForm
@@ -530,7 +530,7 @@ Partial Public Class MainForm
 
 
     Private Sub btnPovratUlazneFakture_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnPovratUlazneFakture.ItemClick
-        If gOnlineOffLine = VrstaRada.Online Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim myform As New GKPovratNalogaForm
             myform.MdiParent = Me
@@ -637,7 +637,7 @@ Partial Public Class MainForm
 
 
     Private Sub btnFUKarticeUsluga_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnFUKarticeUsluga.ItemClick
-        If gOnlineOffLine = VrstaRada.Online Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim myform As RMKarticeUpitnaForm
             myform = New RMKarticeUpitnaForm
@@ -654,7 +654,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnFUPrometUslug_itemClick(sender As Object, e As ItemClickEventArgs) Handles btnFUPrometUsluga.ItemClick
-        If gOnlineOffLine = VrstaRada.Online Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim myform As RMPrometArtikalaUpitna
             myform = New RMPrometArtikalaUpitna
@@ -668,7 +668,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnFUStatistika_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnFUStatistika.ItemClick
-        If gOnlineOffLine = VrstaRada.Online Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim myform As New KarticeRobnoPivot
             myform.myPosiljalac = 0
             myform.myFU = True
@@ -685,7 +685,7 @@ Partial Public Class MainForm
 
 
     Private Sub btnFUTKU2_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnFUTKU2.ItemClick
-        If gOnlineOffLine = VrstaRada.Online Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim myform As RMTrgKnjigeUpitnaForm
             myform = New RMTrgKnjigeUpitnaForm
             myform.myVS = VrsteSkladista.VeleprodajnoSkladiste
@@ -703,7 +703,7 @@ Partial Public Class MainForm
 
 #Region "Avansne fakture"
     Private Sub btnFUServisAvansneFakture_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnFUServisAvansneFakture.ItemClick
-        If gOnlineOffLine = VrstaRada.Online Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim myform As ALServisAvansneFakture
             myform = New ALServisAvansneFakture
             ' ALServisAvansneFakture and ALServisStornoAvansneFakture both get myFaktureUsluga =
@@ -721,7 +721,7 @@ Partial Public Class MainForm
     ''' AddHandler.
     ''' </summary>
     Private Sub btnFUServisStronoAvansneFakture_ItemClick(sender As Object, e As ItemClickEventArgs)
-        If gOnlineOffLine = VrstaRada.Online Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim myform As New ALServisStornoAvansneFakture
             myform.myFaktureUsluga = True
             myform.MdiParent = Me
@@ -732,7 +732,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnFUAvansneStornoAvansne_ItemClick(sender As Object, e As ItemClickEventArgs)
-        If gOnlineOffLine = VrstaRada.Online Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim myform As New ALAvansneFakturePovezivanje
             myform.MdiParent = Me
             myform.Show()
@@ -742,7 +742,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnALImportFileMaker_ItemClick(sender As Object, e As ItemClickEventArgs)
-        If gOnlineOffLine = VrstaRada.Online Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim myform As New ALImportFileMaker
             myform.MdiParent = Me
             myform.Show()
@@ -832,7 +832,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnVPDefinicijaSkladista_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnVPDefinicijaSkladista.ItemClick
-        If gOnlineOffLine = VrstaRada.Online Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             ' Unlike the FaktureForm and KalkulacijeForm buttons above, this window requires
             ' online mode.

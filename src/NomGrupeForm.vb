@@ -104,7 +104,7 @@ Public Class NomGrupeForm
 
         ' The rights and offline check runs after the count check, so it overrides it. Printing
         ' stays available to users without edit rights.
-        If GetUser.UserRights(gFirmaGUID).Sifrarnici = 1 Or gOnlineOffLine = OperationMode.Offline Then
+        If GetUser.UserRights(gFirmaGUID).Sifrarnici = 1 Or gOnlineOffLine = OnlineOffLine.OffLine Then
             btnIzmjeni.Enabled = False
             btnBrisi.Enabled = False
             btnNovi.Enabled = False

@@ -23,7 +23,7 @@ Partial Public Class OstaliForm
 
         ' Archive years come from a background thread and are added to the same table through
         ' DisplayDataGodine.
-        If gOnlineOffLine = OnlineOfflineEnum.Online Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim xClass = New classRMZag
             xClass.ClientForm = Me
             xClass.P09_RMZ_VD = _vrstaDokumenta
@@ -424,7 +424,7 @@ Partial Public Class OstaliForm
     ''' Only available online.
     ''' </summary>
     Private Sub cm_provjeraPomocneEvidencije_Click(sender As Object, e As EventArgs) Handles cm_provjeraPomocneEvidencije.Click
-        If gOnlineOffLine = OnlineOfflineEnum.Online Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim xShowForm As ProvjeraPomEvidencijeForm = New ProvjeraPomEvidencijeForm()
             xShowForm.MdiParent = MdiParent
             xShowForm.myZagID = GVZag.GetFocusedRowCellValue(colRMZ_ID)

@@ -376,7 +376,7 @@ Partial Public Class RadniNalogServisaForm
         End With
         ' Saving only runs online. Offline, the user is told the option is unavailable and the
         ' grid is left alone.
-        If gOnlineOffLine = Enums.OnlineOffLine.OnLine Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             ' The thread saves with zagid as oldID, and SnimiZagEnd uses that id to find the row
             ' added below.
             Dim clSnimiZag As New classRMSnimiZagAsync(Me, isNew, clZag, Me.Name.ToLower, "", "")
@@ -394,7 +394,7 @@ Partial Public Class RadniNalogServisaForm
         End If
         Cursor.Current = Cursors.Default
 
-        If gOnlineOffLine = Enums.OnlineOffLine.OnLine Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             If AllOk Then
                 If isNew Then
                     isLoading = True
@@ -537,7 +537,7 @@ Partial Public Class RadniNalogServisaForm
             .F03_AGP_NAZIV = myArtikalStruktura.GrupaNaziv
             .F10_RMS_MARZAPOS = Decimal.Zero
         End With
-        If gOnlineOffLine = Enums.OnlineOffLine.OnLine Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim clSnimiSta As New classRMSnimiStaAsync(Me, isNew, String.Empty, clSta, Me.Name)
             clSnimiSta.iTip = RMSource.TipRM.RadniNalogServisa
             clSnimiSta.pomocniDS = Nothing

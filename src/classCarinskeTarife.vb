@@ -302,7 +302,7 @@ Public Class classCarinskeTarife
 
         ' Offline, the service is never called. Lookups run on whatever ReadCacheXML returned,
         ' which may be Nothing, and the readers below check for that.
-        If gOnlineOffLine = OnOffLine.OffLine Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             cacheCarinskeTarife_Constructed = True
             Exit Sub
         End If

@@ -263,7 +263,7 @@ Public Class classNaciniPlacanja
         End If
         ' When offline, the cache is marked constructed with whatever the file gave, and that may
         ' be Nothing if no file was read.
-        If gOnlineOffLine = OnlineOfflineStatus.Offline Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             cacheNaciniPlacanja_Constructed = True
             Exit Sub
         End If

@@ -350,6 +350,13 @@ Module modConstants
         KatBr = 3
         BarKod = 4
         Zamjenski = 5
+        VrstaPoziva_Default = BezOznake
+        Standard = BezOznake
+        Standalone = BezOznake
+        Nista = BezOznake
+        NemaPoziva = BezOznake
+        Prikaz = 10
+        AzuriranjeCjenovnika = 11
     End Enum
 
 #End Region 'Kraj Fiksne Uvozne/Izvozne varijable
@@ -811,6 +818,37 @@ Module modConstants
         Novi_Izmjena = 3
         Novi_Brisanje = 4
         Novi_Izmjena_Brisanje = 5
+        Nema_pravo_pregleda = BezPrava
+        Pravo_pregleda = SamoCitanje
+        Pravo_registracije_bez_mogucnosti_ispravke = Novi
+        Dodavanje = Novi
+        Upisivanje = Novi_Izmjena
+        Brisanje = Novi_Izmjena_Brisanje
+        PristupSvimBazama = 6
+        Pravo_datum_dokumenta_PP_PR_otpremnica_RN = 7
+    End Enum
+
+    Enum OperationRightsEnum As Short
+        None = 0
+        Read = 1
+        ReadUpdate = 2
+        ReadUpdateInsert = 3
+    End Enum
+
+    Enum VrstePrikazaEnum As Short
+        Standard = 0
+        AzuriranjeZaglavlja = 1
+    End Enum
+
+    Enum RestoranskaKasaType As Short
+        PRODAVNICA = 0
+    End Enum
+
+    ''' <summary>
+    ''' Vrsta tablice konta koju PartneriForm prikazuje.
+    ''' </summary>
+    Enum tablicaKonta
+        Partneri = 1
     End Enum
 #End Region
 

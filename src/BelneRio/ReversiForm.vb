@@ -310,7 +310,7 @@ Partial Public Class ReversiForm
                 Dim odgovor = gYesNo
                 ' No clears the code and cancels validation so focus stays in the field. Yes keeps
                 ' the duplicate code.
-                If odgovor = ResponseType.No Then
+                If odgovor = ENUM_YES_NO.NO Then
                     _Txt.EditValue = String.Empty
                     e.Cancel = True
                 End If
@@ -427,7 +427,7 @@ Partial Public Class ReversiForm
                 End If
 
                 ' Any answer other than No goes ahead with the delete.
-                If gYesNo = ResponseType.No Then Exit Sub
+                If gYesNo = ENUM_YES_NO.NO Then Exit Sub
 
                 Dim selectedRows As Integer()
                 selectedRows = GVZag.GetSelectedRows()
@@ -501,7 +501,7 @@ Partial Public Class ReversiForm
                     Exit Sub
                 End If
 
-                If gYesNo = ResponseType.No Then Exit Sub
+                If gYesNo = ENUM_YES_NO.NO Then Exit Sub
 
                 Dim selectedRows As Integer()
                 selectedRows = GVSta.GetSelectedRows()

@@ -1,0 +1,165 @@
+' Enumi koje datoteke programa koriste, a nijedna ih ne deklarise.
+
+''' <summary>
+''' Status rada sa serverom, isto znacenje kao gOnlineOffLine (1 = OnLine, 0 = OffLine).
+''' </summary>
+Public Enum OnlineOffLine As Short
+    OffLine = 0
+    OnLine = 1
+End Enum
+
+''' <summary>
+''' Odgovor ShowYesNo u gYesNo (1 = Da, 0 = Ne).
+''' </summary>
+Public Enum ENUM_YES_NO As Short
+    NO = 0
+    YES = 1
+End Enum
+
+''' <summary>
+''' Vrsta dokumenta u DOCFLAG koloni (ista znacenja pod dva imena iz dvije forme).
+''' </summary>
+Public Enum DOCFLAGS As Short
+    EMPTY = 0
+    WORD = 1
+    EXCEL = 2
+    PDF = 3
+    IMAGE = 4
+    ZIP = 5
+    OTHER = 6
+End Enum
+
+Public Enum DocumentFlagEnum As Short
+    Nema = DOCFLAGS.EMPTY
+    Word = DOCFLAGS.WORD
+    Excel = DOCFLAGS.EXCEL
+    PDF = DOCFLAGS.PDF
+    Image = DOCFLAGS.IMAGE
+    Zip = DOCFLAGS.ZIP
+    Ostalo = DOCFLAGS.OTHER
+End Enum
+
+Public Enum RM_Dokumenti_INV
+    InventurListaSaKolicinama = 1
+    InventurListaSaKolicinamaPopunjeno = 2
+    ViskoviIManjkovi = 3
+    ViskoviIManjkoviMinimizirano = 4
+    ViskoviIManjkoviPopunjeno = 5
+    ViskoviIManjkoviBarKod = 6
+    NivelacijaPoInventuri = 7
+    Deklaracije = 8
+End Enum
+
+Public Enum VrsteSkladistaID
+    Veleprodajno = 1
+    Maloprodajno = 2
+    Proizvodno = 3
+End Enum
+
+''' <summary>
+''' Nivoi prava na dokumentu, rastuci: pregled, dodavanje, izmjena, ogranicenje knjizenja.
+''' </summary>
+Public Enum PravaPristupa As Short
+    BezPrava = 0
+    Pregled = 1
+    Dodavanje = 2
+    Izmjena = 3
+    OgranicenjeKnjizenja = 4
+End Enum
+
+Public Enum OsobaPravo As Short
+    Pravo_NONE = 0
+    Pravo_READ_ONLY = 1
+End Enum
+
+Public Enum PristupNivo As Short
+    Pravo_Nema = 0
+    Pravo_Readonly = 1
+End Enum
+
+Public Enum ProfitRestrictionLevel As Short
+    No = 0
+    Yes = 1
+End Enum
+
+Public Enum PumpeSoftverEnum As Short
+    Nema = 0
+    DeltaPetrol = 1
+    Caljkusic = 2
+End Enum
+
+Public Enum enumTipStatistikeGlobal As Short
+    Kadrovska = 1
+    Osnovice = 2
+    Dodaci = 3
+    Obustave = 4
+End Enum
+
+Public Enum PopratniDokument
+    Reklamaciono = 1
+    DOA = 2
+    DAP = 3
+    TransportniNalog = 4
+End Enum
+
+Public Enum ServisiEnum
+    SpajanjeKalkulacija = 1
+    GenerisanjeNaimenovanja = 2
+    GenerisanjeSkarta = 3
+End Enum
+
+Public Enum StatusDataAccessEnum As Short
+    Dnevnik_0 = 0
+    GodinaIzBRD_1 = 1
+    Arhiva_2 = 2
+End Enum
+
+Public Enum Datamodul
+    Nula = 0
+End Enum
+
+Public Enum PozivEnum
+    Standard = 0
+    Forma = 1
+End Enum
+
+Public Enum RadnaZonaProizvoda As Short
+    Arhiva = 0
+End Enum
+
+Public Enum GL_PRO_Values As Short
+    Basic_Minimal_0 = 0
+End Enum
+
+Public Enum EnumPartnerSpisak
+    SpisakPartnera = 1
+End Enum
+
+Public Enum stavkaMeniToPartnerEnum
+    Svi = 1
+End Enum
+
+Public Enum PartneriFormMode
+    Partneri = 1
+    Radnici = 2
+End Enum
+
+Public Enum EditLock
+    UNLOCK = 0
+    LOCK_NG = 1
+End Enum
+
+Public Enum DOCPARENT
+    KUF = 1
+    KIF = 2
+End Enum
+
+Public Enum myPRIKAZTypes
+    S00_Standard = 0
+    S01_PrikazBezStavki = 1
+End Enum
+
+Public Enum VrsteGridovaOstaliTypes
+    Master = 0
+    Detail = 1
+End Enum
