@@ -268,6 +268,32 @@ Namespace DevExpress.Utils
             If container IsNot Nothing Then container.Add(Me)
         End Sub
 
+        Private ReadOnly _tip As New ToolTip()
+        Private ReadOnly _attached As New List(Of Control)
+
+        ' Shows the tips of a control that uses this controller: the handlers of GetActiveObjectInfo say what the
+        ' mouse is over, BeforeShow may change the text; a control's own ToolTip text is shown otherwise.
+        Friend Sub Attach(c As Control)
+            If _attached.Contains(c) Then Return
+            _attached.Add(c)
+            Dim last As Object = Nothing
+            AddHandler c.MouseMove, Sub(s, e)
+                                        Dim a As New ToolTipControllerGetActiveObjectInfoEventArgs(c, e.Location)
+                                        RaiseEvent GetActiveObjectInfo(Me, a)
+                                        If a.Info Is Nothing Then
+                                            If last IsNot Nothing Then _tip.SetToolTip(c, Nothing) : last = Nothing
+                                            Return
+                                        End If
+                                        If Equals(a.Info.Object, last) Then Return
+                                        last = a.Info.Object
+                                        Dim b As New ToolTipControllerShowEventArgs(a.Info.Object, a.Info.Text)
+                                        RaiseEvent BeforeShow(Me, b)
+                                        _tip.AutoPopDelay = AutoPopDelay
+                                        _tip.InitialDelay = InitialDelay
+                                        _tip.SetToolTip(c, If(b.SuperTip IsNot Nothing, b.SuperTip.Text(), b.ToolTip))
+                                    End Sub
+        End Sub
+
         Public Property Rounded As Boolean
         Public Property AutoPopDelay As Integer = 5000
         Public Property AllowHtmlText As Boolean

@@ -173,6 +173,9 @@ Namespace DevExpress.XtraBars
             ti.Enabled = _enabled
             ti.Available = _visibility <> BarItemVisibility.Never
             ti.Image = If(ImageOptions.Image, _glyph)
+            Dim index = If(ImageOptions.ImageIndex >= 0, ImageOptions.ImageIndex, ImageIndex)
+            Dim list = If(Manager Is Nothing, Nothing, TryCast(Manager.Images, ImageList))
+            If ti.Image Is Nothing AndAlso list IsNot Nothing AndAlso index >= 0 AndAlso index < list.Images.Count Then ti.Image = list.Images(index)
             Dim mi = TryCast(ti, ToolStripMenuItem)
             If mi IsNot Nothing AndAlso _shortcut IsNot Nothing AndAlso ToolStripManager.IsValidShortcut(_shortcut.Key) Then mi.ShortcutKeys = _shortcut.Key
             If mi IsNot Nothing AndAlso Not String.IsNullOrEmpty(ShortcutKeyDisplayString) Then mi.ShortcutKeyDisplayString = ShortcutKeyDisplayString

@@ -446,7 +446,17 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property ImageOptions As ButtonImageOptions
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
         Public Property StyleController As Object
+
         Public Property ToolTipController As ToolTipController
+            Get
+                Return _toolTipController
+            End Get
+            Set(value As ToolTipController)
+                _toolTipController = value
+                If value IsNot Nothing Then value.Attach(Me)
+            End Set
+        End Property
+        Private _toolTipController As ToolTipController
 
         Public Property SuperTip As SuperToolTip
             Get
@@ -636,8 +646,18 @@ Namespace DevExpress.XtraEditors
         Public Property EnterMoveNextControl As Boolean
         Public Property StyleController As Object
         Public Property MenuManager As Object
-        Public Property ToolTipController As ToolTipController
         Public Property ToolTipTitle As String
+
+        Public Property ToolTipController As ToolTipController
+            Get
+                Return _toolTipController
+            End Get
+            Set(value As ToolTipController)
+                _toolTipController = value
+                If value IsNot Nothing Then value.Attach(Me)
+            End Set
+        End Property
+        Private _toolTipController As ToolTipController
 
         Public Property ToolTip As String
             Get
@@ -705,6 +725,12 @@ Namespace DevExpress.XtraEditors
             If value Is Nothing OrElse IsDBNull(value) Then Return ""
             If TypeOf value Is String Then Return CStr(value)
             If Properties.DisplayFormat.FormatType <> FormatType.None AndAlso Properties.DisplayFormat.FormatString <> "" Then Return Properties.DisplayFormat.Format(value)
+            If Properties.Mask.MaskType = Mask.MaskType.Numeric AndAlso Properties.Mask.EditMask <> "" AndAlso TypeOf value Is IFormattable Then
+                Try
+                    Return DirectCast(value, IFormattable).ToString(Properties.Mask.EditMask, CultureInfo.CurrentCulture)
+                Catch ex As FormatException
+                End Try
+            End If
             Return Convert.ToString(value, CultureInfo.CurrentCulture)
         End Function
 

@@ -28,13 +28,44 @@ Namespace DevExpress.XtraLayout
             AppearanceItemCaptionDisabled = New AppearanceObject
         End Sub
 
+        Private _text As String = ""
+        Private _textVisible As Boolean = True
+        Private _textLocation As Locations = Locations.Left
+
         Public Property Name As String
-        Public Property Text As String = ""
         Public Property Location As Point
         Public Property Size As Size
         Public Property TextSize As Size
-        Public Property TextVisible As Boolean = True
-        Public Property TextLocation As Locations = Locations.Left
+
+        Public Property Text As String
+            Get
+                Return _text
+            End Get
+            Set(value As String)
+                _text = If(value, "")
+                If Owner IsNot Nothing Then Owner.Arrange()
+            End Set
+        End Property
+
+        Public Property TextVisible As Boolean
+            Get
+                Return _textVisible
+            End Get
+            Set(value As Boolean)
+                _textVisible = value
+                If Owner IsNot Nothing Then Owner.Arrange()
+            End Set
+        End Property
+
+        Public Property TextLocation As Locations
+            Get
+                Return _textLocation
+            End Get
+            Set(value As Locations)
+                _textLocation = value
+                If Owner IsNot Nothing Then Owner.Arrange()
+            End Set
+        End Property
         Public Property TextToControlDistance As Integer = 5
         Public Property TextAlignMode As TextAlignModeItem
         Public Property CustomizationFormText As String
@@ -74,8 +105,19 @@ Namespace DevExpress.XtraLayout
         Public Event Click As EventHandler
         Public Event DoubleClick As EventHandler
 
-        Public Property Control As Control
+        Private _control As Control
+
         Public Property ControlAlignment As ContentAlignment
+
+        Public Property Control As Control
+            Get
+                Return _control
+            End Get
+            Set(value As Control)
+                _control = value
+                If Owner IsNot Nothing Then Owner.Arrange()
+            End Set
+        End Property
 
         Friend Sub RaiseClick()
             RaiseEvent Click(Me, EventArgs.Empty)
