@@ -277,10 +277,7 @@ Namespace DevExpress.XtraBars
         Friend Overrides Function CreateStripItem(link As BarItemLink) As ToolStripItem
             Dim mi As New ToolStripMenuItem()
             BarItemLinkCollection.Fill(mi.DropDownItems, ItemLinks)
-            AddHandler mi.DropDownOpening, Sub(s, e)
-                                               mi.DropDownItems.Clear()
-                                               BarItemLinkCollection.Fill(mi.DropDownItems, ItemLinks)
-                                           End Sub
+            AddHandler mi.DropDownOpening, Sub(s, e) BarItemLinkCollection.Fill(mi.DropDownItems, ItemLinks)
             Return Register(mi)
         End Function
     End Class
@@ -322,8 +319,12 @@ Namespace DevExpress.XtraBars
             Return Add(item, beginGroup)
         End Function
 
-        ' Puts strip items for the links into a strip's items, with separators where a group begins.
+        ' Puts strip items for the links into a strip's items (in place of the ones there), with separators where a group begins.
         Friend Shared Sub Fill(items As ToolStripItemCollection, links As IEnumerable(Of BarItemLink))
+            For Each old In items.Cast(Of ToolStripItem)().ToArray()
+                old.Dispose()
+            Next
+            items.Clear()
             For Each link In links
                 If link.Item Is Nothing Then Continue For
                 If link.BeginGroup AndAlso items.Count > 0 Then items.Add(New ToolStripSeparator())
@@ -567,7 +568,6 @@ Namespace DevExpress.XtraBars
             Dim m As New ContextMenuStrip()
             m.Items.Add(New ToolStripSeparator())
             AddHandler m.Opening, Sub(s, e)
-                                      m.Items.Clear()
                                       BarItemLinkCollection.Fill(m.Items, ItemLinks)
                                       e.Cancel = m.Items.Count = 0
                                   End Sub

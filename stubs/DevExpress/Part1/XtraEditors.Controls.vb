@@ -90,9 +90,20 @@ Namespace DevExpress.XtraEditors.Controls
                        appearancePressed As DevExpress.Utils.AppearanceObject, appearanceDisabled As DevExpress.Utils.AppearanceObject,
                        toolTip As String, tag As Object, superTip As DevExpress.Utils.SuperToolTip, enableImageTransparency As Boolean)
             Me.Kind = kind
+            Me.Caption = caption
+            Me.ToolTip = toolTip
         End Sub
 
         Public Property Kind As ButtonPredefines
+        Friend Caption As String
+        Friend ToolTip As String
+
+        ' The text that names the button where it is offered in a menu.
+        Friend Function MenuText() As String
+            If Not String.IsNullOrEmpty(Caption) Then Return Caption
+            If Not String.IsNullOrEmpty(ToolTip) Then Return ToolTip
+            Return Kind.ToString()
+        End Function
     End Class
 
     Public Class ImageComboBoxItem

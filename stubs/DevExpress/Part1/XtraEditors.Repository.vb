@@ -167,6 +167,11 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property Precision As Integer = 6
         Public Property ShowCloseButton As Boolean
         Public Event Leave As EventHandler
+
+        ' For a grid whose cell editor this item is: the editor was left.
+        Friend Sub OnLeave(e As EventArgs)
+            RaiseEvent Leave(Me, e)
+        End Sub
     End Class
 
     Public Class RepositoryItemSpinEdit

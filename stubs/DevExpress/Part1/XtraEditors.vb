@@ -1242,11 +1242,19 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
             MyBase.OnKeyDown(e)
-            If Not e.Handled AndAlso e.KeyCode = Keys.Delete AndAlso e.Control AndAlso _properties.Buttons.Count > 1 Then
-                RaiseEvent ButtonClick(Me, New ButtonPressedEventArgs(_properties.Buttons(1)))
-                e.Handled = True
-            End If
             If Not DroppedDown Then EditorKeys.MoveNextOnEnter(Me, EnterMoveNextControl, e)
+        End Sub
+
+        ' The editor's buttons other than its drop-down arrow are offered in a menu on a right click.
+        Protected Overrides Sub OnMouseUp(e As MouseEventArgs)
+            MyBase.OnMouseUp(e)
+            If e.Button <> MouseButtons.Right OrElse ContextMenuStrip IsNot Nothing OrElse Not Enabled Then Return
+            Dim m As New ContextMenuStrip()
+            For Each b In _properties.Buttons.Where(Function(x) x.Kind <> ButtonPredefines.Combo)
+                Dim button = b
+                m.Items.Add(button.MenuText(), Nothing, Sub(s, a) RaiseEvent ButtonClick(Me, New ButtonPressedEventArgs(button)))
+            Next
+            If m.Items.Count > 0 Then m.Show(Me, e.Location)
         End Sub
 
         Protected Overrides Sub OnGotFocus(e As EventArgs)

@@ -96,6 +96,9 @@ Namespace DevExpress.XtraTab
         End Sub
 
         Private Sub EndInit() Implements ISupportInitialize.EndInit
+            For Each p In TabPages.OfType(Of XtraTabPage)().Where(Function(x) x.HideWhenAdded).ToArray()
+                p.PageVisible = False
+            Next
             _prev = SelectedTabPage
         End Sub
     End Class
@@ -110,6 +113,7 @@ Namespace DevExpress.XtraTab
 
         Private _hiddenFrom As TabControl
         Private _hiddenIndex As Integer
+        Friend HideWhenAdded As Boolean
 
         Public Sub New()
             UseVisualStyleBackColor = True
@@ -122,9 +126,10 @@ Namespace DevExpress.XtraTab
         ' A hidden page leaves its tab control and goes back to its place when shown.
         Public Property PageVisible As Boolean
             Get
-                Return _hiddenFrom Is Nothing
+                Return _hiddenFrom Is Nothing AndAlso Not HideWhenAdded
             End Get
             Set(value As Boolean)
+                HideWhenAdded = Not value AndAlso Parent Is Nothing
                 If Not value AndAlso _hiddenFrom Is Nothing AndAlso Parent IsNot Nothing Then
                     _hiddenFrom = DirectCast(Parent, TabControl)
                     _hiddenIndex = _hiddenFrom.TabPages.IndexOf(Me)
