@@ -446,7 +446,17 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property ImageOptions As ButtonImageOptions
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
         Public Property StyleController As Object
+
         Public Property ToolTipController As ToolTipController
+            Get
+                Return _toolTipController
+            End Get
+            Set(value As ToolTipController)
+                _toolTipController = value
+                If value IsNot Nothing Then value.Attach(Me)
+            End Set
+        End Property
+        Private _toolTipController As ToolTipController
 
         Public Property SuperTip As SuperToolTip
             Get
@@ -636,8 +646,18 @@ Namespace DevExpress.XtraEditors
         Public Property EnterMoveNextControl As Boolean
         Public Property StyleController As Object
         Public Property MenuManager As Object
-        Public Property ToolTipController As ToolTipController
         Public Property ToolTipTitle As String
+
+        Public Property ToolTipController As ToolTipController
+            Get
+                Return _toolTipController
+            End Get
+            Set(value As ToolTipController)
+                _toolTipController = value
+                If value IsNot Nothing Then value.Attach(Me)
+            End Set
+        End Property
+        Private _toolTipController As ToolTipController
 
         Public Property ToolTip As String
             Get
@@ -705,6 +725,12 @@ Namespace DevExpress.XtraEditors
             If value Is Nothing OrElse IsDBNull(value) Then Return ""
             If TypeOf value Is String Then Return CStr(value)
             If Properties.DisplayFormat.FormatType <> FormatType.None AndAlso Properties.DisplayFormat.FormatString <> "" Then Return Properties.DisplayFormat.Format(value)
+            If Properties.Mask.MaskType = Mask.MaskType.Numeric AndAlso Properties.Mask.EditMask <> "" AndAlso TypeOf value Is IFormattable Then
+                Try
+                    Return DirectCast(value, IFormattable).ToString(Properties.Mask.EditMask, CultureInfo.CurrentCulture)
+                Catch ex As FormatException
+                End Try
+            End If
             Return Convert.ToString(value, CultureInfo.CurrentCulture)
         End Function
 
@@ -1216,11 +1242,19 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
             MyBase.OnKeyDown(e)
-            If Not e.Handled AndAlso e.KeyCode = Keys.Delete AndAlso e.Control AndAlso _properties.Buttons.Count > 1 Then
-                RaiseEvent ButtonClick(Me, New ButtonPressedEventArgs(_properties.Buttons(1)))
-                e.Handled = True
-            End If
             If Not DroppedDown Then EditorKeys.MoveNextOnEnter(Me, EnterMoveNextControl, e)
+        End Sub
+
+        ' The editor's buttons other than its drop-down arrow are offered in a menu on a right click.
+        Protected Overrides Sub OnMouseUp(e As MouseEventArgs)
+            MyBase.OnMouseUp(e)
+            If e.Button <> MouseButtons.Right OrElse ContextMenuStrip IsNot Nothing OrElse Not Enabled Then Return
+            Dim m As New ContextMenuStrip()
+            For Each b In _properties.Buttons.Where(Function(x) x.Kind <> ButtonPredefines.Combo)
+                Dim button = b
+                m.Items.Add(button.MenuText(), Nothing, Sub(s, a) RaiseEvent ButtonClick(Me, New ButtonPressedEventArgs(button)))
+            Next
+            If m.Items.Count > 0 Then m.Show(Me, e.Location)
         End Sub
 
         Protected Overrides Sub OnGotFocus(e As EventArgs)
