@@ -47,6 +47,7 @@ Namespace DevExpress.Data
     End Enum
 
     Public Enum UnboundColumnType
+        [Bound]
         [String]
         [Decimal]
         [Object]

@@ -22,6 +22,7 @@ Namespace DevExpress.XtraGrid.Columns
     End Enum
 
     Public Enum FixedStyle
+        [None]
         [Left]
     End Enum
 

@@ -496,12 +496,46 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim col = ColumnOf(column)
             Dim value = GetRowCellValue(rowHandle, column)
             Dim text = If(col IsNot Nothing, col.DisplayFormat.Format(value), FormatInfo.FormatValue("", value))
+            If col IsNot Nothing AndAlso col.ColumnEdit IsNot Nothing Then
+                Dim shown = EditorText(col.ColumnEdit, value)
+                If shown IsNot Nothing Then text = shown
+            End If
             If col IsNot Nothing Then
                 Dim e As New CustomColumnDisplayTextEventArgs(col, value, text)
                 RaiseEvent CustomColumnDisplayText(Me, e)
                 text = e.DisplayText
             End If
             Return text
+        End Function
+
+        Private Shared ReadOnly _editorsWithoutText As New HashSet(Of Object)
+
+        ' The text a column's editor shows for a value: a combo item's description or a lookup's display member (read late-bound).
+        Private Shared Function EditorText(editor As Object, value As Object) As String
+            If _editorsWithoutText.Contains(editor) Then Return Nothing
+            Try
+                Select Case editor.GetType().Name
+                    Case "RepositoryItemImageComboBox"
+                        For Each it As Object In CType(editor.Items, IEnumerable)
+                            If ValuesEqual(it.Value, value) Then Return CStr(it.Description)
+                        Next
+                        Return Nothing
+                    Case "RepositoryItemLookUpEdit"
+                        Dim src As Object = editor.DataSource
+                        If src Is Nothing Then Return Nothing
+                        Dim vm = CStr(editor.ValueMember), dm = CStr(editor.DisplayMember)
+                        Dim props = ListBindingHelper.GetListItemProperties(src)
+                        Dim vp = props.Find(vm, True), dp = props.Find(dm, True)
+                        If vp Is Nothing OrElse dp Is Nothing Then Return Nothing
+                        For Each it As Object In CType(ListBindingHelper.GetList(src), IEnumerable)
+                            If ValuesEqual(vp.GetValue(it), value) Then Return Convert.ToString(dp.GetValue(it))
+                        Next
+                        Return Nothing
+                End Select
+            Catch ex As Exception When TypeOf ex Is MissingMemberException OrElse TypeOf ex Is InvalidCastException
+            End Try
+            _editorsWithoutText.Add(editor)
+            Return Nothing
         End Function
 
         Private Function DisplayTextOf(item As Object, col As GridColumn) As String
@@ -977,6 +1011,9 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler h.MouseMove, Sub(s, e) RaiseEvent MouseMove(Me, e)
             AddHandler h.EditingControlShowing, Sub(s, e) RaiseEvent ShownEditor(Me, EventArgs.Empty)
             AddHandler h.DataError, Sub(s, e) e.ThrowException = False
+            AddHandler h.CurrentCellDirtyStateChanged, Sub(s, e)
+                                                           If h.IsCurrentCellDirty AndAlso TypeOf h.CurrentCell Is DataGridViewCheckBoxCell Then h.CommitEdit(DataGridViewDataErrorContexts.Commit)
+                                                       End Sub
             AddHandler h.HandleCreated, Sub(s, e) PostRefresh()
             AddHandler h.Scroll, Sub(s, e) UpdateFooter()
             OnDataSourceChanged()

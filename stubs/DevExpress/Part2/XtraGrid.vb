@@ -187,12 +187,12 @@ Namespace DevExpress.XtraGrid
         Friend Owner As GridControl
 
         Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
-            ' Enter, Tab and Escape reach the view's KeyDown first, as keys of the grid.
+            ' Enter and Escape reach the view's KeyDown as keys of the grid; Enter does not move to the next row.
             Dim key = keyData And Keys.KeyCode
             If Not IsCurrentCellInEditMode AndAlso (key = Keys.Enter OrElse key = Keys.Escape) Then
                 Dim e As New KeyEventArgs(keyData)
                 OnKeyDown(e)
-                If e.Handled Then Return True
+                If e.Handled OrElse key = Keys.Enter Then Return True
             End If
             Return MyBase.ProcessDialogKey(keyData)
         End Function

@@ -131,7 +131,7 @@ Namespace DevExpress.XtraPivotGrid
         Public Property AreaIndex As Integer = -1
         Public Property Visible As Boolean = True
         Public Property Caption As String = ""
-        Public Property Area As PivotArea
+        Public Property Area As PivotArea = PivotArea.FilterArea
         Public Property Width As Integer = 100
         Public Property MinWidth As Integer = 20
         Public Property SummaryType As PivotSummaryType
