@@ -20,11 +20,13 @@ Namespace DevExpress.XtraGrid.Views.BandedGrid
     Public Class AdvBandedGridView
         Inherits GridView
 
-        Private ReadOnly _optionsView As New BandedGridOptionsView
+        Friend Overrides Function NewOptionsView() As GridOptionsView
+            Return New BandedGridOptionsView
+        End Function
 
-        Public Overrides ReadOnly Property OptionsView As GridOptionsView
+        Public Shadows ReadOnly Property OptionsView As BandedGridOptionsView
             Get
-                Return _optionsView
+                Return CType(MyBase.OptionsView, BandedGridOptionsView)
             End Get
         End Property
 

@@ -144,7 +144,17 @@ Namespace DevExpress.XtraGrid.Views.Grid
     Public Class GridView
         Inherits ColumnView
 
-        Public Overridable ReadOnly Property OptionsView As New GridOptionsView
+        Private ReadOnly _optionsView As GridOptionsView = NewOptionsView()
+
+        Public ReadOnly Property OptionsView As GridOptionsView
+            Get
+                Return _optionsView
+            End Get
+        End Property
+
+        Friend Overridable Function NewOptionsView() As GridOptionsView
+            Return New GridOptionsView
+        End Function
         Public ReadOnly Property OptionsBehavior As New GridOptionsBehavior
         Public ReadOnly Property OptionsFilter As New GridOptionsFilter
         Public ReadOnly Property OptionsNavigation As New GridOptionsNavigation
