@@ -331,7 +331,10 @@ Namespace DevExpress.XtraGrid.Views.Base
             _prevFocused = _focused
             _focused = newFocus
             _focusedKey = newKey
-            _selected.RemoveWhere(Function(k) Not _rows.Any(Function(o) KeyOf(o) Is k))
+            If _selected.Count > 0 Then
+                Dim shown As New HashSet(Of Object)(_rows.Select(Function(o) KeyOf(o)))
+                _selected.RemoveWhere(Function(k) Not shown.Contains(k))
+            End If
         End Sub
         Private _prevFocused As Integer = GridControl.InvalidRowHandle
 
@@ -1048,7 +1051,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                     h.Columns.Clear()
                     _hostCols = New List(Of GridColumn)
                     If sel Then
-                        h.Columns.Add(New DataGridViewCheckBoxColumn With {.Width = 24, .HeaderText = "", .SortMode = DataGridViewColumnSortMode.NotSortable})
+                        h.Columns.Add(New DataGridViewCheckBoxColumn With {.Width = 30, .HeaderText = "", .SortMode = DataGridViewColumnSortMode.NotSortable, .AutoSizeMode = DataGridViewAutoSizeColumnMode.None})
                         _hostCols.Add(Nothing)
                     End If
                     For Each c In vis
