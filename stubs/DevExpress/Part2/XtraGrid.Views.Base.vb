@@ -15,7 +15,20 @@ Namespace DevExpress.XtraGrid.Views.Base
         Friend UpdateLock As Integer
 
         Public Property Name As String = ""
-        Public Property ViewCaption As String = ""
+        Private _viewCaption As String = ""
+
+        Public Property ViewCaption As String
+            Get
+                Return _viewCaption
+            End Get
+            Set(value As String)
+                _viewCaption = value
+                OnViewCaptionChanged()
+            End Set
+        End Property
+
+        Friend Overridable Sub OnViewCaptionChanged()
+        End Sub
         Public Property BorderStyle As DevExpress.XtraEditors.Controls.BorderStyles
         Public Property DetailHeight As Integer = 350
         Public Property ChildGridLevelName As String = ""
@@ -210,8 +223,10 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         ' ---- data ----
+        ' The list the view shows: a table's DataView, or the list itself.
         Public ReadOnly Property DataSource As Object
             Get
+                If _list IsNot Nothing Then Return _list
                 If GridControl Is Nothing Then Return Nothing
                 Return GridControl.DataSource
             End Get
@@ -220,7 +235,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Friend Overrides Sub OnDataSourceChanged()
             If _bindingList IsNot Nothing Then RemoveHandler _bindingList.ListChanged, AddressOf OnListChanged
             _list = Nothing : _bindingList = Nothing : _props = Nothing
-            Dim src = DataSource
+            Dim src = If(GridControl Is Nothing, Nothing, GridControl.DataSource)
             If TypeOf src Is DataSet Then
                 Dim ds = DirectCast(src, DataSet)
                 src = If(ds.Tables.Count > 0, ds.Tables(0), Nothing)
@@ -882,7 +897,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim hi As New GridHitInfo With {.HitPoint = pt}
             Dim h = _attachedHost
             If h Is Nothing Then Return hi
-            Dim t = h.HitTest(pt.X, pt.Y)
+            Dim t = h.HitTest(pt.X - h.Left, pt.Y - h.Top)
             Dim col As GridColumn = If(t.ColumnIndex >= 0 AndAlso t.ColumnIndex < _hostCols.Count, _hostCols(t.ColumnIndex), Nothing)
             Select Case t.Type
                 Case DataGridViewHitTestType.ColumnHeader
@@ -1234,7 +1249,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             If e.RowIndex < 0 Then Return
             Dim handle = HandleOfHostRow(e.RowIndex)
             Dim h = _attachedHost
-            Dim loc = h.PointToClient(Control.MousePosition)
+            Dim loc = GridControl.PointToClient(Control.MousePosition)
             RaiseEvent RowClick(Me, New DevExpress.XtraGrid.Views.Grid.RowClickEventArgs(New MouseEventArgs(e.Button, clicks, loc.X, loc.Y, e.Delta), handle))
         End Sub
 

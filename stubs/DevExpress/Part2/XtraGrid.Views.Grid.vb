@@ -238,6 +238,27 @@ Namespace DevExpress.XtraGrid.Views.Grid
             h.AutoSizeColumnsMode = If(OptionsView.ColumnAutoWidth, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
             h.CellBorderStyle = If(OptionsView.ShowHorizontalLines = DevExpress.Utils.DefaultBoolean.False, DataGridViewCellBorderStyle.None, DataGridViewCellBorderStyle.Single)
             h.StandardTab = Not OptionsNavigation.UseTabKey
+            ShowCaption()
+        End Sub
+
+        Private _captionLabel As Label
+
+        Friend Overrides Sub OnViewCaptionChanged()
+            If _captionLabel IsNot Nothing Then _captionLabel.Text = ViewCaption
+        End Sub
+
+        ' The view caption above the rows.
+        Private Sub ShowCaption()
+            Dim gc = GridControl
+            If OptionsView.ShowViewCaption AndAlso _captionLabel Is Nothing Then
+                _captionLabel = New Label With {.Dock = DockStyle.Top, .Height = 20, .TextAlign = ContentAlignment.MiddleCenter, .BackColor = SystemColors.ControlDark, .ForeColor = SystemColors.ControlLightLight}
+                gc.Controls.Add(_captionLabel)
+                gc.Host.BringToFront()
+            End If
+            If _captionLabel IsNot Nothing Then
+                _captionLabel.Visible = OptionsView.ShowViewCaption
+                _captionLabel.Text = ViewCaption
+            End If
         End Sub
 
         ' ---- grouping: the stand-in sorts by the grouped columns and shows no group rows ----
