@@ -138,7 +138,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private _editor As ActiveEditorInfo
         Private _customizationForm As Form
         Private _footer As Panel
-        Private _userAction As Boolean
         Friend SortLock As Integer
 
         Public ReadOnly Property OptionsLayout As New ColumnViewOptionsLayout
@@ -431,7 +430,9 @@ Namespace DevExpress.XtraGrid.Views.Base
             Set(value As Integer)
                 EnsureRows()
                 If value = GridControl.AutoFilterRowHandle Then
-                    If Not FilterRowOn Then Return
+                    If Not FilterRowOn OrElse _filterBoxes.Count = 0 Then Return
+                    _filterBoxes.Values.First().Focus()
+                    Return
                 ElseIf value = GridControl.NewItemRowHandle OrElse value = GridControl.InvalidRowHandle Then
                     Return
                 ElseIf _rows.Count = 0 Then
@@ -616,7 +617,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Sub MakeRowVisible(rowHandle As Integer)
             Dim h = _attachedHost
             If h Is Nothing OrElse Not IsValidRowHandle(rowHandle) Then Return
-            Dim r = rowHandle + RowOffset()
+            Dim r = rowHandle
             If r < h.RowCount AndAlso Not h.Rows(r).Displayed Then
                 Try
                     h.FirstDisplayedScrollingRowIndex = r
@@ -803,6 +804,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             If String.IsNullOrEmpty(text) Then
                 If Not _filter.Values.Remove(col) Then Return
             Else
+                Dim old As String = Nothing
+                If _filter.Values.TryGetValue(col, old) AndAlso old = text Then Return
                 _filter.Values(col) = text
             End If
             _dirty = True
@@ -964,20 +967,15 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         ' ---- the DataGridView ----
-        Private Function RowOffset() As Integer
-            Return If(FilterRowOn, 1, 0)
-        End Function
-
         Private Function HandleOfHostRow(r As Integer) As Integer
             If r < 0 Then Return GridControl.InvalidRowHandle
-            If FilterRowOn AndAlso r = 0 Then Return GridControl.AutoFilterRowHandle
-            Return r - RowOffset()
+            Return r
         End Function
 
         Private Sub InvalidateHostRow(rowHandle As Integer)
             Dim h = _attachedHost
             If h Is Nothing OrElse _syncing Then Return
-            Dim r = rowHandle + RowOffset()
+            Dim r = rowHandle
             If rowHandle >= 0 AndAlso r < h.RowCount Then h.InvalidateRow(r)
         End Sub
 
@@ -1020,12 +1018,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler h.ColumnWidthChanged, AddressOf Host_ColumnWidthChanged
             AddHandler h.CellFormatting, AddressOf Host_CellFormatting
             AddHandler h.CellPainting, AddressOf Host_CellPainting
-            AddHandler h.MouseDown, Sub(s, e)
-                                        _userAction = True
-                                        RaiseEvent MouseDown(Me, e)
-                                    End Sub
-            AddHandler h.MouseUp, Sub(s, e) _userAction = False
-            AddHandler h.KeyUp, Sub(s, e) _userAction = False
+            AddHandler h.MouseDown, Sub(s, e) RaiseEvent MouseDown(Me, e)
             AddHandler h.MouseMove, Sub(s, e) RaiseEvent MouseMove(Me, e)
             AddHandler h.EditingControlShowing, Sub(s, e) RaiseEvent ShownEditor(Me, EventArgs.Empty)
             AddHandler h.DataError, Sub(s, e) e.ThrowException = False
@@ -1033,7 +1026,11 @@ Namespace DevExpress.XtraGrid.Views.Base
                                                            If h.IsCurrentCellDirty AndAlso TypeOf h.CurrentCell Is DataGridViewCheckBoxCell Then h.CommitEdit(DataGridViewDataErrorContexts.Commit)
                                                        End Sub
             AddHandler h.HandleCreated, Sub(s, e) PostRefresh()
-            AddHandler h.Scroll, Sub(s, e) UpdateFooter()
+            AddHandler h.Scroll, Sub(s, e)
+                                     UpdateFooter()
+                                     UpdateFilterStrip()
+                                 End Sub
+            AddHandler h.Enter, AddressOf Host_Enter
             OnDataSourceChanged()
         End Sub
 
@@ -1042,7 +1039,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         Friend Overrides Sub OnHostKeyDown(e As KeyEventArgs)
-            _userAction = True
             RaiseEvent KeyDown(Me, e)
         End Sub
 
@@ -1084,12 +1080,10 @@ Namespace DevExpress.XtraGrid.Views.Base
                 End If
                 h.RowHeadersVisible = IndicatorOn
                 h.MultiSelect = MultiSelectOn AndAlso Not sel
-                Dim wanted = _rows.Count + RowOffset()
+                Dim wanted = _rows.Count
                 If h.RowCount <> wanted Then
-                    h.RowCount = 0
-                    If h.Columns.Count > 0 Then h.RowCount = wanted
+                    If h.Columns.Count > 0 Then h.RowCount = wanted Else h.RowCount = 0
                 End If
-                If FilterRowOn AndAlso h.RowCount > 0 Then h.Rows(0).Frozen = True
                 Dim sorts = SortColumns()
                 For i = 0 To _hostCols.Count - 1
                     Dim c = _hostCols(i)
@@ -1104,13 +1098,14 @@ Namespace DevExpress.XtraGrid.Views.Base
                 _syncing = False
             End Try
             UpdateFooter()
+            UpdateFilterStrip()
         End Sub
 
         Private Sub PushFocusToHost()
             Dim h = _attachedHost
             If h Is Nothing OrElse h.Columns.Count = 0 Then Return
-            Dim r = If(_focused = GridControl.AutoFilterRowHandle, 0, _focused + RowOffset())
-            If _focused = GridControl.InvalidRowHandle OrElse r < 0 OrElse r >= h.RowCount Then Return
+            Dim r = _focused
+            If _focused < 0 OrElse r < 0 OrElse r >= h.RowCount Then Return
             Dim was = _syncing
             _syncing = True
             Try
@@ -1133,7 +1128,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim was = _syncing
             _syncing = True
             Try
-                Dim off = RowOffset()
+                Dim off = 0
                 For r = off To h.RowCount - 1
                     Dim s = _selected.Contains(KeyOf(_rows(r - off)))
                     If h.Rows(r).Selected <> s Then h.Rows(r).Selected = s
@@ -1147,10 +1142,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             If e.ColumnIndex < 0 OrElse e.ColumnIndex >= _hostCols.Count Then Return
             Dim c = _hostCols(e.ColumnIndex)
             Dim handle = HandleOfHostRow(e.RowIndex)
-            If handle = GridControl.AutoFilterRowHandle Then
-                If c IsNot Nothing AndAlso Not IsCheckColumn(c) Then e.Value = GetRowCellValue(handle, c)
-                Return
-            End If
             If handle < 0 OrElse handle >= _rows.Count Then Return
             If c Is Nothing Then
                 e.Value = _selected.Contains(KeyOf(_rows(handle)))
@@ -1165,9 +1156,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private Sub Host_CellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs)
             Dim c = If(e.ColumnIndex >= 0 AndAlso e.ColumnIndex < _hostCols.Count, _hostCols(e.ColumnIndex), Nothing)
             Dim handle = HandleOfHostRow(e.RowIndex)
-            If handle = GridControl.AutoFilterRowHandle Then
-                e.Cancel = c Is Nothing OrElse IsCheckColumn(c) OrElse Not c.OptionsFilter.AllowAutoFilter
-            ElseIf c Is Nothing Then
+            If c Is Nothing Then
                 e.Cancel = False
             Else
                 e.Cancel = Not (IsEditable AndAlso c.OptionsColumn.AllowEdit AndAlso Not c.OptionsColumn.ReadOnly)
@@ -1188,10 +1177,6 @@ Namespace DevExpress.XtraGrid.Views.Base
                     End If
                     RaiseEvent SelectionChanged(Me, New DevExpress.Data.SelectionChangedEventArgs(If(CBool(e.Value), CollectionChangeAction.Add, CollectionChangeAction.Remove), handle))
                 End If
-                Return
-            End If
-            If handle = GridControl.AutoFilterRowHandle Then
-                SetRowCellValue(handle, c, e.Value)
                 Return
             End If
             Dim value = e.Value
@@ -1223,11 +1208,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             If h Is Nothing OrElse h.CurrentCell Is Nothing Then Return
             Dim handle = HandleOfHostRow(h.CurrentCell.RowIndex)
             If handle = _focused Then Return
-            ' the grid moves onto the filter row by itself when shown; only a person's click or key takes focus there
-            If handle = GridControl.AutoFilterRowHandle AndAlso Not _userAction Then
-                If _focused >= 0 Then PushFocusToHost()
-                Return
-            End If
+            If _focused = GridControl.AutoFilterRowHandle AndAlso Not h.Focused Then Return
             EnsureRows()
             SetFocus(handle, False)
         End Sub
@@ -1237,7 +1218,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim h = _attachedHost
             If h Is Nothing OrElse Not h.MultiSelect Then Return
             _selected.Clear()
-            Dim off = RowOffset()
+            Dim off = 0
             For Each r As DataGridViewRow In h.SelectedRows
                 Dim hd = r.Index - off
                 If hd >= 0 AndAlso hd < _rows.Count Then _selected.Add(KeyOf(_rows(hd)))
@@ -1274,12 +1255,90 @@ Namespace DevExpress.XtraGrid.Views.Base
             _hostSignature = String.Join("|", VisibleColumnList().Select(Function(x) x.FieldName & ":" & x.GetTextCaption() & ":" & x.Width & ":" & IsCheckColumn(x))) & "|" & (CheckBoxSelectOn AndAlso MultiSelectOn)
             _syncing = False
             UpdateFooter()
+            UpdateFilterStrip()
+        End Sub
+
+        ' Back from the filter strip into the rows.
+        Private Sub Host_Enter(sender As Object, e As EventArgs)
+            If _focused <> GridControl.AutoFilterRowHandle Then Return
+            Dim h = _attachedHost
+            Dim r = If(h.CurrentCell IsNot Nothing, h.CurrentCell.RowIndex, 0)
+            EnsureRows()
+            If _rows.Count = 0 Then Return
+            SetFocus(Math.Max(0, Math.Min(r, _rows.Count - 1)), True)
+        End Sub
+
+        ' The auto-filter row: a strip of text boxes above the rows, one under each column header.
+        Private _filterStrip As Panel
+        Private ReadOnly _filterBoxes As New Dictionary(Of GridColumn, TextBox)
+        Private _syncingStrip As Boolean
+
+        Private Sub UpdateFilterStrip()
+            Dim h = _attachedHost
+            If h Is Nothing Then Return
+            If Not FilterRowOn Then
+                If _filterStrip IsNot Nothing Then _filterStrip.Visible = False
+                Return
+            End If
+            If _filterStrip Is Nothing Then
+                _filterStrip = New Panel With {.Dock = DockStyle.Top, .Height = 22, .BackColor = SystemColors.Info}
+                GridControl.Controls.Add(_filterStrip)
+                h.BringToFront()
+            End If
+            _filterStrip.Visible = True
+            _syncingStrip = True
+            Try
+                Dim wanted As New HashSet(Of GridColumn)
+                For i = 0 To _hostCols.Count - 1
+                    Dim c = _hostCols(i)
+                    If c Is Nothing OrElse IsCheckColumn(c) OrElse Not c.OptionsFilter.AllowAutoFilter Then Continue For
+                    Dim r = h.GetColumnDisplayRectangle(i, False)
+                    If r.Width = 0 Then Continue For
+                    wanted.Add(c)
+                    Dim tb As TextBox = Nothing
+                    If Not _filterBoxes.TryGetValue(c, tb) Then
+                        tb = New TextBox With {.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle}
+                        Dim col = c
+                        AddHandler tb.TextChanged, Sub(s, e) If Not _syncingStrip Then SetFilter(col, DirectCast(s, TextBox).Text)
+                        AddHandler tb.Enter, AddressOf FilterBox_Enter
+                        AddHandler tb.KeyDown, AddressOf FilterBox_KeyDown
+                        _filterBoxes.Add(c, tb)
+                        _filterStrip.Controls.Add(tb)
+                    End If
+                    tb.SetBounds(r.Left + h.Left, 1, r.Width, 20)
+                    Dim v As String = Nothing
+                    _filter.Values.TryGetValue(c, v)
+                    If tb.Text <> If(v, "") Then tb.Text = If(v, "")
+                Next
+                For Each c In _filterBoxes.Keys.Where(Function(x) Not wanted.Contains(x)).ToList()
+                    _filterBoxes(c).Dispose()
+                    _filterBoxes.Remove(c)
+                Next
+            Finally
+                _syncingStrip = False
+            End Try
+        End Sub
+
+        Private Sub FilterBox_Enter(sender As Object, e As EventArgs)
+            If _focused = GridControl.AutoFilterRowHandle Then Return
+            _prevFocused = _focused
+            _focused = GridControl.AutoFilterRowHandle
+            _focusedKey = Nothing
+            RaiseFocusChanged()
+        End Sub
+
+        Private Sub FilterBox_KeyDown(sender As Object, e As KeyEventArgs)
+            GridControl.OnHostKeyDown(e)
+            If e.Handled Then Return
+            If e.KeyCode = Keys.Down OrElse e.KeyCode = Keys.Enter Then
+                e.Handled = True
+                _attachedHost.Focus()
+            End If
         End Sub
 
         Private Sub Host_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
             Dim handle = HandleOfHostRow(e.RowIndex)
             If handle < 0 OrElse handle >= _rows.Count OrElse e.ColumnIndex >= _hostCols.Count Then
-                If handle = GridControl.AutoFilterRowHandle Then e.CellStyle.BackColor = SystemColors.Info
                 Return
             End If
             StyleRow(handle, e.CellStyle, _attachedHost.Rows(e.RowIndex).Selected)

@@ -239,7 +239,7 @@ Namespace DevExpress.XtraGrid
             AddHandler Host.MouseUp, Sub(s, e) OnMouseUp(e)
         End Sub
 
-        Private Sub OnHostKeyDown(e As KeyEventArgs)
+        Friend Sub OnHostKeyDown(e As KeyEventArgs)
             RaiseEvent ProcessGridKey(Me, e)
             If e.Handled Then Return
             If _mainView IsNot Nothing Then _mainView.OnHostKeyDown(e)
