@@ -29,6 +29,7 @@ Partial Module modPomocneFunkcije
         tblSheme = 11
         tblArtikli = 12
         tblArtikalBarKodovi = 13
+        tblArtikliBarKodovi = tblArtikalBarKodovi
         tblSklad = 14
         tblSkladCijene = 15
         tblSkladUserRights = 16

@@ -3,6 +3,7 @@ Imports System.Text
 Imports System.Security.Cryptography
 Imports System.Configuration
 Imports System.Reflection
+Imports System.ServiceModel
 
 Partial Module modPomocneFunkcije
 
@@ -364,7 +365,7 @@ Partial Module modPomocneFunkcije
 #Region " Adrese servisa "
 
     Friend Const CLOUD_BASE_ADDRESS_KEY As String = "CloudBaseAddress"
-    Friend Const CLOUD_BASE_ADDRESS_DEFAULT As String = "http://127.0.0.1:8731/"
+    Friend Const CLOUD_BASE_ADDRESS_DEFAULT As String = "http://127.0.0.1:8733/"
 
     ''' <summary>
     ''' Osnovna adresa servera (appSettings CloudBaseAddress), uvijek sa "/" na kraju.
@@ -402,6 +403,44 @@ Partial Module modPomocneFunkcije
 
 #End Region
 
+#Region " Folderi i vrijeme "
+
+    ''' <summary>
+    ''' Folderi programa: gMyDocFolder, folder firme i korisnika u njemu, gTempFolder.
+    ''' </summary>
+    Friend Sub Folder_Structure()
+        Try
+            Directory.CreateDirectory(gMyDocFolder)
+            If Not String.IsNullOrEmpty(gFirmaGUID) Then
+                Directory.CreateDirectory(String.Format("{0}{1}\", gMyDocFolder, gFirmaGUID))
+                If Not String.IsNullOrEmpty(GetUser.UserID) Then Directory.CreateDirectory(String.Format("{0}{1}\{2}\", gMyDocFolder, gFirmaGUID, GetUser.UserID))
+            End If
+            Directory.CreateDirectory(gTempFolder)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Vrijeme servera (CloudCommon); bez veze lokalno vrijeme.
+    ''' </summary>
+    Friend Function GetSQLDate() As Date
+        Try
+            Dim ws As New CloudCommon.CloudCommonClient
+            ws.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+            ws.ClientCredentials.UserName.Password = gAutoLoginPassword
+            ws.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudCommon"))
+            Dim sMessage As String = String.Empty
+            Dim d As Date = ws.GetSQLDate(sMessage)
+            ws.Close()
+            If sMessage <> "" Then Return Now
+            Return d
+        Catch ex As Exception
+            Return Now
+        End Try
+    End Function
+
+#End Region
+
 #Region " Kriptovanje "
 
     Private Function KljucKriptovanja(ByVal Kljuc As String, ByVal Duzina As Integer) As Byte()
@@ -417,7 +456,11 @@ Partial Module modPomocneFunkcije
     ''' <summary>
     ''' AES (kljuc i IV iz SHA-256 kljuca), rezultat u Base64. Bez kljuca koristi gRegName.
     ''' </summary>
-    Friend Function EncryptString(ByVal Tekst As String, Optional ByVal Kljuc As String = "") As String
+    Friend Function EncryptString(ByVal Tekst As String) As String
+        Return EncryptString(Tekst, "")
+    End Function
+
+    Friend Function EncryptString(ByVal Tekst As String, ByVal Kljuc As String) As String
         Using aes As Aes = Aes.Create()
             aes.Key = KljucKriptovanja(Kljuc, 32)
             aes.IV = KljucKriptovanja(StrReverse(NullToPrazno(If(String.IsNullOrEmpty(Kljuc), gRegName, Kljuc))), 16)
@@ -428,7 +471,11 @@ Partial Module modPomocneFunkcije
         End Using
     End Function
 
-    Friend Function DecryptString(ByVal Tekst As Object, Optional ByVal Kljuc As String = "") As String
+    Friend Function DecryptString(ByVal Tekst As Object) As String
+        Return DecryptString(Tekst, "")
+    End Function
+
+    Friend Function DecryptString(ByVal Tekst As Object, ByVal Kljuc As String) As String
         Dim s As String = NullToPrazno(Tekst)
         If s = "" Then Return String.Empty
         Using aes As Aes = Aes.Create()

@@ -87,21 +87,6 @@ Partial Module modPomocneFunkcije
 
 #Region " Lokalni kes "
 
-    ''' <summary>
-    ''' Folderi programa: gMyDocFolder, folder firme i korisnika u njemu, gTempFolder.
-    ''' </summary>
-    Friend Sub Folder_Structure()
-        Try
-            Directory.CreateDirectory(gMyDocFolder)
-            If Not String.IsNullOrEmpty(gFirmaGUID) Then
-                Directory.CreateDirectory(String.Format("{0}{1}\", gMyDocFolder, gFirmaGUID))
-                If Not String.IsNullOrEmpty(GetUser.UserID) Then Directory.CreateDirectory(String.Format("{0}{1}\{2}\", gMyDocFolder, gFirmaGUID, GetUser.UserID))
-            End If
-            Directory.CreateDirectory(gTempFolder)
-        Catch ex As Exception
-        End Try
-    End Sub
-
     Private Function FajlKesa(ByVal Ime As String) As String
         Return String.Format("{0}{1}\{2}.xml", gMyDocFolder, gFirmaGUID, Ime)
     End Function
@@ -187,23 +172,6 @@ Partial Module modPomocneFunkcije
                 If Not classSitni.cacheSitni_Constructed Then classSitni.QueueSitni(0)
         End Select
     End Sub
-
-    ''' <summary>
-    ''' Vrijeme servera (CloudCommon); bez veze lokalno vrijeme.
-    ''' </summary>
-    Friend Function GetSQLDate() As Date
-        Try
-            Dim ws As New CloudCommon.CloudCommonClient
-            ws.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
-            ws.ClientCredentials.UserName.Password = gAutoLoginPassword
-            ws.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudCommon"))
-            Dim d As Date = ws.GetSQLDate()
-            ws.Close()
-            Return d
-        Catch ex As Exception
-            Return Now
-        End Try
-    End Function
 
     ''' <summary>
     ''' Konekcija na lokalnu SQL bazu POS kase (POSKasa_SQLServer, POSKasa_SQLUID, POSKasa_SQLLozinka).
