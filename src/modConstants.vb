@@ -64,6 +64,7 @@ Module modConstants
     Friend gAutoLoginPassword As String = ""
     Friend gAutoLogin As Short = 0                                          'Da li vrati On. Onemogucava da se radi. Ovaj ne podrzava sql
     Friend gInputFormOdogovor As String = ""
+    Friend gNumKonta As String = ""
 
     Friend gOnlineOffLine As Short = 1
     Friend gOnlineOfflineClient As Short = 1

@@ -168,7 +168,7 @@ Partial Module modMain
     End Function
 
     ''' <summary>
-    ''' Kasa ove masine: prodavnica i kasa iz registra (POSProdavnica, POSKasa pod gRegistryName).
+    ''' Kasa ove masine: prodavnica i kasa iz registra (ELPOSProdavnica, ELPOSKasa pod gRegistryName).
     ''' Bez njih kasa ostaje nedefinirana.
     ''' </summary>
     Friend Sub InicijalizacijaPosKase()
@@ -178,8 +178,8 @@ Partial Module modMain
         Try
             Using rk As RegistryKey = Registry.CurrentUser.OpenSubKey(gRegistryName)
                 If rk IsNot Nothing Then
-                    prodavnica = rk.GetValue("POSProdavnica")
-                    kasa = rk.GetValue("POSKasa")
+                    prodavnica = rk.GetValue("ELPOSProdavnica")
+                    kasa = rk.GetValue("ELPOSKasa")
                 End If
             End Using
         Catch ex As Exception

@@ -72,9 +72,32 @@ Partial Module modMain
         End Try
     End Function
 
+    ''' <summary>
+    ''' Korisnici firme (USERID, US_IME, US_PREZIME) u mColUsers, po USERID.
+    ''' </summary>
     Friend Sub RefreshColUsers()
-        mColUsers = New colUsers
-        If Not String.IsNullOrEmpty(mUser.UserID) Then mColUsers.Add(mUser, mUser.UserID)
+        Dim novi As New colUsers
+        If Not String.IsNullOrEmpty(mUser.UserID) Then novi.Add(mUser, mUser.UserID)
+        Try
+            Dim xws = KorisniciClient()
+            Dim podaci As Byte() = xws.GetAllUsersForFirma(gFirmaGUID)
+            xws.Close()
+            If podaci IsNot Nothing AndAlso podaci.Length > 0 Then
+                Dim ds As DataSet = UnZip_MS_HDD(New IO.MemoryStream(podaci))
+                If ds IsNot Nothing AndAlso ds.Tables.Count > 0 AndAlso ds.Tables(0).Columns.Contains("USERID") Then
+                    For Each r As DataRow In ds.Tables(0).Rows
+                        Dim u As New classUser
+                        u.UserID = NullToPrazno(r("USERID"))
+                        If ds.Tables(0).Columns.Contains("US_IME") Then u.Ime = NullToPrazno(r("US_IME"))
+                        If ds.Tables(0).Columns.Contains("US_PREZIME") Then u.Prezime = NullToPrazno(r("US_PREZIME"))
+                        If u.UserID <> "" Then novi.Add(u, u.UserID)
+                    Next
+                End If
+            End If
+        Catch ex As Exception
+            ErrorLog("RefreshColUsers", gFirmaGUID, ex.ToString)
+        End Try
+        mColUsers = novi
     End Sub
 
 #End Region

@@ -174,12 +174,12 @@ Partial Module modPomocneFunkcije
     End Sub
 
     ''' <summary>
-    ''' Konekcija na lokalnu SQL bazu POS kase (POSKasa_SQLServer, POSKasa_SQLUID, POSKasa_SQLLozinka).
+    ''' Konekcija na lokalnu SQL bazu POS kase (BASEPREFIX + firma) na POSKasa_SQLServer.
     ''' </summary>
     Friend Function GetDBLokalniPOS() As String
         Dim b As New SqlClient.SqlConnectionStringBuilder
         b.DataSource = POSKasa_SQLServer
-        b.InitialCatalog = "LineWinPOS"
+        b.InitialCatalog = BASEPREFIX & gFirmaGUID
         If String.IsNullOrEmpty(POSKasa_SQLUID) Then
             b.IntegratedSecurity = True
         Else
@@ -291,7 +291,7 @@ Partial Module modPomocneFunkcije
     ''' Nacini isporuke po indeksu (RMZ_ISPORUKA_NACIN).
     ''' </summary>
     Friend Function Get_nizIsporukeNacin() As String()
-        Return New String() {"", "Kupac preuzima", "Dostava prodavca", "Prevoznik", "Posta"}
+        Return New String() {"0.Nije odredjeno", "1.Kupac preuzima", "2.Dostava prodavca", "3.Prevoznik", "4.Posta"}
     End Function
 
     ''' <summary>
@@ -315,15 +315,12 @@ Partial Module modPomocneFunkcije
     End Function
 
     ''' <summary>
-    ''' Tarifa artikla kao poreska grupa fiskalnog uredjaja.
+    ''' Oznaka poreske grupe fiskalnog uredjaja: tarifa artikla (prazna je E, opca stopa).
     ''' </summary>
     Friend Function NamjestiTarifuNSC_Peldetix(ByVal Tarifa As Object) As String
-        Select Case NullToPrazno(Tarifa).Trim.ToUpper
-            Case "E" : Return "2"
-            Case "K" : Return "3"
-            Case "A", "" : Return "1"
-            Case Else : Return "4"
-        End Select
+        Dim t As String = NullToPrazno(Tarifa).Trim.ToUpper
+        If t = "" Then t = "E"
+        Return t
     End Function
 
     ''' <summary>
@@ -338,16 +335,28 @@ Partial Module modPomocneFunkcije
     End Function
 
     ''' <summary>
-    ''' Ucitava fiskalne postavke ove masine (gDTFikalni) iz lokalnog fajla.
+    ''' Fiskalne postavke firme na ovoj masini (FiskalnePostavke.xml u folderu firme, kako ih snima
+    ''' FiskalnePostavkeForm) u gDTFikalni i Fisk*G; bez fajla nema fiskalnog uredjaja.
     ''' </summary>
     Friend Sub InicijalizacijaFiskalnihUredjaja()
-        Dim fajl As String = String.Format("{0}{1}\Fiskalni.xml", gMyDocFolder, gFirmaGUID)
+        Dim fajl As String = String.Format("{0}{1}\", gMyDocFolder, gFirmaGUID) & "FiskalnePostavke.xml"
+        FiskVrstaG = FiskalniPrinter.NEPOSTOJECI
+        FiskPeldetixModelG = String.Empty
+        FiskIOSAG = String.Empty
+        FiskOutG = String.Empty
+        FiskInG = String.Empty
         Try
-            If File.Exists(fajl) Then
-                Dim ds As New DataSet
-                ds.ReadXml(fajl, XmlReadMode.ReadSchema)
-                If ds.Tables.Count > 0 Then gDTFikalni = ds.Tables(0)
-            End If
+            If Not File.Exists(fajl) Then Exit Sub
+            Dim dt As New DataTable
+            dt.ReadXml(fajl)
+            gDTFikalni = dt
+            If dt.Rows.Count = 0 Then Exit Sub
+            Dim r As DataRow = dt.Rows(0)
+            If dt.Columns.Contains("driver") AndAlso Not IsDBNull(r("driver")) Then FiskVrstaG = CType(NullToInt16(r("driver")), FiskalniPrinter)
+            If dt.Columns.Contains("model") Then FiskPeldetixModelG = NullToPrazno(r("model"))
+            If dt.Columns.Contains("iosa") Then FiskIOSAG = NullToPrazno(r("iosa"))
+            If dt.Columns.Contains("outfolder") Then FiskOutG = NullToPrazno(r("outfolder"))
+            If dt.Columns.Contains("infolder") Then FiskInG = NullToPrazno(r("infolder"))
         Catch ex As Exception
             ErrorLog("InicijalizacijaFiskalnihUredjaja", fajl, ex.ToString)
         End Try
