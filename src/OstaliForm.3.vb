@@ -283,17 +283,17 @@ Partial Public Class OstaliForm
                 Dim vec As String() = retVal.Split("|")
                 Select Case System.IO.Path.GetExtension(vec(0).ToString())
                     Case ".doc", ".docx"
-                        View.SetFocusedRowCellValue(colDOCFLAG, DocumentFlagEnum.Word)
+                        View.SetFocusedRowCellValue(colDOCFLAG, DOCFLAGS.WORD)
                     Case ".xls", ".xlsx"
-                        View.SetFocusedRowCellValue(colDOCFLAG, DocumentFlagEnum.Excel)
+                        View.SetFocusedRowCellValue(colDOCFLAG, DOCFLAGS.EXCEL)
                     Case ".pdf"
-                        View.SetFocusedRowCellValue(colDOCFLAG, DocumentFlagEnum.PDF)
+                        View.SetFocusedRowCellValue(colDOCFLAG, DOCFLAGS.PDF)
                     Case ".jpg", ".png"
-                        View.SetFocusedRowCellValue(colDOCFLAG, DocumentFlagEnum.Image)
+                        View.SetFocusedRowCellValue(colDOCFLAG, DOCFLAGS.IMAGE)
                     Case ".zip", ".rar"
-                        View.SetFocusedRowCellValue(colDOCFLAG, DocumentFlagEnum.Zip)
+                        View.SetFocusedRowCellValue(colDOCFLAG, DOCFLAGS.ZIP)
                     Case Else
-                        View.SetFocusedRowCellValue(colDOCFLAG, DocumentFlagEnum.Ostalo)
+                        View.SetFocusedRowCellValue(colDOCFLAG, DOCFLAGS.OTHER)
                 End Select
                 ' Setting DDC after the flag is what switches the context menu to view and delete
                 ' for this row.
@@ -330,17 +330,17 @@ Partial Public Class OstaliForm
         If xRed >= 0 Then
             Select Case xType
                 Case ".doc", ".docx"
-                    GVZag.SetRowCellValue(xRed, colDOCFLAG, DocumentFlagEnum.Word)
+                    GVZag.SetRowCellValue(xRed, colDOCFLAG, DOCFLAGS.WORD)
                 Case ".xls", ".xlsx"
-                    GVZag.SetRowCellValue(xRed, colDOCFLAG, DocumentFlagEnum.Excel)
+                    GVZag.SetRowCellValue(xRed, colDOCFLAG, DOCFLAGS.EXCEL)
                 Case ".pdf"
-                    GVZag.SetRowCellValue(xRed, colDOCFLAG, DocumentFlagEnum.PDF)
+                    GVZag.SetRowCellValue(xRed, colDOCFLAG, DOCFLAGS.PDF)
                 Case ".jpg", ".png"
-                    GVZag.SetRowCellValue(xRed, colDOCFLAG, DocumentFlagEnum.Image)
+                    GVZag.SetRowCellValue(xRed, colDOCFLAG, DOCFLAGS.IMAGE)
                 Case ".zip", ".rar"
-                    GVZag.SetRowCellValue(xRed, colDOCFLAG, DocumentFlagEnum.Zip)
+                    GVZag.SetRowCellValue(xRed, colDOCFLAG, DOCFLAGS.ZIP)
                 Case Else
-                    GVZag.SetRowCellValue(xRed, colDOCFLAG, DocumentFlagEnum.Ostalo)
+                    GVZag.SetRowCellValue(xRed, colDOCFLAG, DOCFLAGS.OTHER)
             End Select
 
             GVZag.SetRowCellValue(xRed, colRMZ_DDC, NoviDoc)
@@ -363,7 +363,7 @@ Partial Public Class OstaliForm
             ' flag as they were.
             If String.IsNullOrWhiteSpace(xRetVal) Then
                 View.SetRowCellValue(View.FocusedRowHandle, colRMZ_DDC, String.Empty)
-                View.SetRowCellValue(View.FocusedRowHandle, colDOCFLAG, DocumentFlagEnum.Nema)
+                View.SetRowCellValue(View.FocusedRowHandle, colDOCFLAG, DOCFLAGS.EMPTY)
             End If
         End If
     End Sub

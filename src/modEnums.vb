@@ -17,26 +17,16 @@ Public Enum ENUM_YES_NO As Short
 End Enum
 
 ''' <summary>
-''' Vrsta dokumenta u DOCFLAG koloni (ista znacenja pod dva imena iz dvije forme).
+''' Ikona dokumenta u DOCFLAG koloni (iste vrijednosti koje InventuraForm upisuje).
 ''' </summary>
 Public Enum DOCFLAGS As Short
     EMPTY = 0
-    WORD = 1
     EXCEL = 2
-    PDF = 3
-    IMAGE = 4
-    ZIP = 5
-    OTHER = 6
-End Enum
-
-Public Enum DocumentFlagEnum As Short
-    Nema = DOCFLAGS.EMPTY
-    Word = DOCFLAGS.WORD
-    Excel = DOCFLAGS.EXCEL
-    PDF = DOCFLAGS.PDF
-    Image = DOCFLAGS.IMAGE
-    Zip = DOCFLAGS.ZIP
-    Ostalo = DOCFLAGS.OTHER
+    IMAGE = 3
+    PDF = 4
+    OTHER = 5
+    WORD = 6
+    ZIP = 7
 End Enum
 
 Public Enum RM_Dokumenti_INV
