@@ -275,7 +275,7 @@ Partial Public Class OstaliForm
                 Case VrsteDokumenata.OstaliDokumentiProizvodnje
                     xOpisDoc = LR(1211) & ": " & View.GetRowCellValue(View.FocusedRowHandle, colRMZ_DOK) & " (" & View.GetRowCellValue(View.FocusedRowHandle, colRMZ_DATDOK) & ")"
             End Select
-            Dim retVal As String = classDocumentManager.Browse(VrsteGridovaOstaliTypes.Detail, xID, xOpisDoc)
+            Dim retVal As String = classDocumentManager.Browse(DOCPARENT.RobnoMaterijalno, xID, xOpisDoc)
             ' Browse returns either text starting with "ERROR:" or pipe-separated fields. The flag
             ' comes from the extension of the first field, so "a/b.pdf|x" gives PDF. The
             ' comparison is case-sensitive, so ".PDF" lands in Ostalo.
@@ -314,7 +314,7 @@ Partial Public Class OstaliForm
             SetHourGlass(True)
             Dim xForm = New DocManUploadTempForm()
             xForm.NoviOpis = xDescription
-            xForm.Vrsta = DocumentManager.docModule.RMS_01
+            xForm.Vrsta = DOCPARENT.RobnoMaterijalno
             xForm.DocID = xID
             xForm.SetDocCallback = New SetPartnerDelegat(AddressOf UploadIztempCallback)
             xForm.ShowDialog()

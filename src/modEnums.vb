@@ -139,17 +139,26 @@ Public Enum EditLock
     LOCK_NG = 1
 End Enum
 
-Public Enum DOCPARENT
-    KUF = 1
-    KIF = 2
+''' <summary>
+''' Vrsta (modul) dokumenta u upravljanju dokumentima: kodovi koje classDocumentManager.Browse
+''' pretvara u folder.
+''' </summary>
+Public Enum DOCPARENT As Short
+    Firma = 0
+    GlavnaKnjiga = 1
+    KUF = GlavnaKnjiga
+    KIF = GlavnaKnjiga
+    RobnoMaterijalno = 2
+    StalnaSredstva = 5
+    Ugovori = 7
+    Tenderi = 99
+    Artikli = 100
+    Partneri = 200
+    Skladista = 300
+    Temp = 400
 End Enum
 
 Public Enum myPRIKAZTypes
     S00_Standard = 0
     S01_PrikazBezStavki = 1
-End Enum
-
-Public Enum VrsteGridovaOstaliTypes
-    Master = 0
-    Detail = 1
 End Enum
