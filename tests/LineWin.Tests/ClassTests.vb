@@ -35,4 +35,89 @@ Public Class ClassTests
         Assert.Equal(3D, dt.Rows(0)("KOL"))
     End Sub
 
+    <Fact>
+    Public Sub Fefo3CodeCarriesTheExpiryDateAndTheStatusFollowsTheDocumentDates()
+        Dim sifra As String = clsFEFO3.SetDateToSifra("12345", New Date(2027, 3, 9))
+        Assert.Equal(11, sifra.Length)
+        Assert.Equal(New Date(2027, 3, 9), clsFEFO3.GetDateFromString(sifra))
+        Assert.Equal(Nothing, clsFEFO3.GetDateFromString("12345"))
+        ' Past its date on the document date: blocked; only on the accompanying document's date: asked.
+        Assert.Equal(2, clsFEFO3.StatusStavke(sifra, New Date(2027, 3, 10), New Date(2027, 3, 1), New Date(2027, 3, 9), 6))
+        Assert.Equal(1, clsFEFO3.StatusStavke(sifra, New Date(2027, 3, 1), New Date(2027, 3, 10), New Date(2027, 3, 9), 6))
+        Assert.Equal(0, clsFEFO3.StatusStavke(sifra, New Date(2027, 3, 1), New Date(2027, 3, 2), New Date(2027, 3, 9), 6))
+    End Sub
+
+#If ISSUE8_CLASSES Then
+    ' These need classes that are still on src/NotYetBuilt.props (they wait for the modules and the
+    ' DevExpress stand-in); define ISSUE8_CLASSES once classSklad, classPartneri and
+    ' GridCheckMarkSelection are in the build.
+
+    <Fact>
+    Public Sub WarehouseLookupKeepsActiveWarehousesOfTheKindAndLeavesOneOut()
+        Dim dt As New DataTable("tblSklad")
+        dt.Columns.Add("SKL_ID", GetType(Integer))
+        dt.Columns.Add("SKL_NAZIV", GetType(String))
+        dt.Columns.Add("SKL_VRSTA_SKLADISTA", GetType(Byte))
+        dt.Columns.Add("SKL_AKTIVNO", GetType(Boolean))
+        dt.Rows.Add(1, "VP 1", 1, True)
+        dt.Rows.Add(2, "MP 1", 2, True)
+        dt.Rows.Add(3, "VP 2", 1, True)
+        dt.Rows.Add(4, "VP stari", 1, False)
+        dt.PrimaryKey = New DataColumn() {dt.Columns("SKL_ID")}
+        classSklad.cacheSklad = dt
+
+        Dim lookup As DataTable = classSklad.PopulateLookupSklad(1, 3)
+        Assert.Equal(1, lookup.Rows.Count)
+        Assert.Equal(1, lookup.Rows(0)("SKL_ID"))
+        Assert.Equal(3, classSklad.PopulateLookupSklad(0, -1).Rows.Count)
+        Assert.Equal(3, classSklad.PopulateGridSklad(False, 1).Count)
+    End Sub
+
+    <Fact>
+    Public Sub PartnerLookupWithoutEmployeesLeavesOutTypeAndInactive()
+        Dim dt As New DataTable("tblPartneri")
+        dt.Columns.Add("P_SIFRA", GetType(String))
+        dt.Columns.Add("P_NAZIV", GetType(String))
+        dt.Columns.Add("P_TIP", GetType(String))
+        dt.Columns.Add("P_AKTIVNO", GetType(Boolean))
+        dt.Rows.Add("K1", "Kupac", "254", True)
+        dt.Rows.Add("R1", "Radnik", "256", True)
+        dt.Rows.Add("K2", "Stari kupac", "255", False)
+        dt.PrimaryKey = New DataColumn() {dt.Columns("P_SIFRA")}
+        classPartneri.cachePartneri = dt
+
+        Dim kupci As DataTable = classPartneri.PopulateLookupLINQ_KratkiBezZaposlenih()
+        Assert.Equal(1, kupci.Rows.Count)
+        Assert.Equal("K1", kupci.Rows(0)("Sifra"))
+        Assert.Equal("Radnik", New classPartneri("R1").Naziv)
+        Assert.Equal("", New classPartneri("K2", True).Naziv)
+    End Sub
+
+    <Fact>
+    Public Sub CheckMarkSelectionKeepsTheMarkedRowsInOrder()
+        Dim dt As New DataTable("Stavke")
+        dt.Columns.Add("ID", GetType(Integer))
+        dt.Rows.Add(10)
+        dt.Rows.Add(20)
+        dt.Rows.Add(30)
+        Dim grid As New DevExpress.XtraGrid.GridControl()
+        Dim view As New DevExpress.XtraGrid.Views.Grid.GridView(grid)
+        grid.MainView = view
+        grid.DataSource = dt
+        Dim sel As New GridCheckMarkSelection(view, False)
+
+        sel.SelectRow(2, True)
+        sel.SelectRow(0, True)
+        sel.SelectRow(2, True)
+        Assert.Equal(2, sel.SelectedCount)
+        Assert.Equal(30, CType(sel.GetSelectedRow(0), DataRowView)("ID"))
+        Assert.True(sel.IsRowSelected(0))
+        Assert.False(sel.IsRowSelected(1))
+        sel.SelectRow(2, False)
+        Assert.Equal(1, sel.SelectedCount)
+        sel.ClearSelection()
+        Assert.Equal(0, sel.SelectedCount)
+    End Sub
+#End If
+
 End Class
