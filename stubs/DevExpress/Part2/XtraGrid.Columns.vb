@@ -366,6 +366,7 @@ Namespace DevExpress.XtraGrid.Columns
                 If i IsNot Nothing Then Add(i)
             Next
             If _view IsNot Nothing Then
+                _view.PendingGroupCount = -1
                 For Each c In _view.Columns
                     c.GroupIndexValue = -1
                 Next

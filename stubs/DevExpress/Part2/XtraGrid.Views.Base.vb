@@ -138,6 +138,26 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private _editor As ActiveEditorInfo
         Private _customizationForm As Form
         Private _footer As Panel
+        Private ReadOnly _groups As New Dictionary(Of Integer, GroupInfo)
+        Private _topGroups As New List(Of GroupInfo)
+        Private _hostEntries As New List(Of Integer)
+        Private ReadOnly _hostRowOf As New Dictionary(Of Integer, Integer)
+        Private ReadOnly _expandedPaths As New HashSet(Of String)
+        Private ReadOnly _collapsedPaths As New HashSet(Of String)
+        Private _expandAll As Boolean
+
+        ' A group row: the rows with one value of a grouped column (under its parent group).
+        Friend Class GroupInfo
+            Public Handle As Integer
+            Public Level As Integer
+            Public Column As GridColumn
+            Public Value As Object
+            Public FirstData As Integer
+            Public DataCount As Integer
+            Public Parent As GroupInfo
+            Public Path As String
+            Public ReadOnly Children As New List(Of Integer)
+        End Class
         Friend SortLock As Integer
 
         Public ReadOnly Property OptionsLayout As New ColumnViewOptionsLayout
@@ -158,6 +178,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Event RowClick(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowClickEventArgs)
         Public Event RowStyle(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowStyleEventArgs)
         Public Event RowCellStyle(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs)
+        Public Event CustomDrawGroupRow(sender As Object, e As RowObjectCustomDrawEventArgs)
         Public Event CustomDrawRowIndicator(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowIndicatorCustomDrawEventArgs)
 
         Public Sub New()
@@ -218,6 +239,19 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Return True
             End Get
         End Property
+        Friend Overridable ReadOnly Property ShowGroupedColumnsOn As Boolean
+            Get
+                Return True
+            End Get
+        End Property
+        Friend Overridable ReadOnly Property GroupsExpandedByDefault As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+        Friend Overridable Function GroupSummaryItems() As IEnumerable(Of DevExpress.XtraGrid.GridSummaryItem)
+            Return New DevExpress.XtraGrid.GridSummaryItem() {}
+        End Function
         Friend Overridable Sub StyleRow(handle As Integer, style As DataGridViewCellStyle, selected As Boolean)
         End Sub
 
@@ -330,10 +364,15 @@ Namespace DevExpress.XtraGrid.Views.Base
                 items = ordered.ToList()
             End If
             _rows = items
+            Dim focusedGroupPath = If(_groups.ContainsKey(_focused), _groups(_focused).Path, Nothing)
+            BuildGroups()
             ' keep the focused row on the same record where it is still shown
             Dim newFocus = GridControl.InvalidRowHandle
+            Dim sameGroup = If(focusedGroupPath Is Nothing, Nothing, _groups.Values.FirstOrDefault(Function(g) g.Path = focusedGroupPath))
             If _focused = GridControl.AutoFilterRowHandle AndAlso FilterRowOn Then
                 newFocus = _focused
+            ElseIf sameGroup IsNot Nothing Then
+                newFocus = sameGroup.Handle
             ElseIf _rows.Count > 0 Then
                 Dim idx = -1
                 If _focusedKey IsNot Nothing Then idx = _rows.FindIndex(Function(o) KeyOf(o) Is _focusedKey)
@@ -341,6 +380,10 @@ Namespace DevExpress.XtraGrid.Views.Base
                 newFocus = idx
             End If
             Dim newKey = If(newFocus >= 0, KeyOf(_rows(newFocus)), Nothing)
+            If newFocus >= 0 AndAlso _groups.Count > 0 AndAlso Not _hostRowOf.ContainsKey(newFocus) AndAlso sameGroup Is Nothing AndAlso _focusedKey Is Nothing Then
+                newFocus = _hostEntries(0)
+                newKey = If(newFocus >= 0, KeyOf(_rows(newFocus)), Nothing)
+            End If
             If newFocus <> _focused OrElse newKey IsNot _focusedKey Then _pendingFocusEvent = True
             _prevFocused = _focused
             _focused = newFocus
@@ -351,6 +394,137 @@ Namespace DevExpress.XtraGrid.Views.Base
             End If
         End Sub
         Private _prevFocused As Integer = GridControl.InvalidRowHandle
+
+        Private Sub BuildGroups()
+            _groups.Clear()
+            _topGroups = New List(Of GroupInfo)
+            Dim gcols = _columns.Where(Function(x) x.GroupIndexValue >= 0).OrderBy(Function(x) x.GroupIndexValue).ToList()
+            If gcols.Count > 0 Then
+                Dim stack As New List(Of GroupInfo)
+                Dim nextHandle = -1
+                For h = 0 To _rows.Count - 1
+                    Dim item = _rows(h)
+                    Dim lvl = 0
+                    While lvl < stack.Count AndAlso ValuesEqual(stack(lvl).Value, ItemValue(item, gcols(lvl), gcols(lvl).FieldName))
+                        lvl += 1
+                    End While
+                    stack.RemoveRange(lvl, stack.Count - lvl)
+                    For l = lvl To gcols.Count - 1
+                        Dim g As New GroupInfo With {.Handle = nextHandle, .Level = l, .Column = gcols(l), .Value = ItemValue(item, gcols(l), gcols(l).FieldName), .FirstData = h, .Parent = If(l > 0, stack(l - 1), Nothing)}
+                        g.Path = If(g.Parent Is Nothing, "", g.Parent.Path & ChrW(1)) & Convert.ToString(g.Value)
+                        nextHandle -= 1
+                        _groups.Add(g.Handle, g)
+                        If g.Parent Is Nothing Then _topGroups.Add(g) Else g.Parent.Children.Add(g.Handle)
+                        stack.Add(g)
+                    Next
+                    stack(stack.Count - 1).Children.Add(h)
+                    For Each g In stack
+                        g.DataCount += 1
+                    Next
+                Next
+            End If
+            BuildHostEntries()
+        End Sub
+
+        ' The rows the grid shows: group rows, and the data rows of expanded groups.
+        Private Sub BuildHostEntries()
+            _hostEntries = New List(Of Integer)
+            If _groups.Count = 0 Then
+                _hostEntries.AddRange(Enumerable.Range(0, _rows.Count))
+            Else
+                For Each g In _topGroups
+                    AddVisible(g)
+                Next
+            End If
+            _hostRowOf.Clear()
+            For i = 0 To _hostEntries.Count - 1
+                _hostRowOf(_hostEntries(i)) = i
+            Next
+        End Sub
+
+        Private Sub AddVisible(g As GroupInfo)
+            _hostEntries.Add(g.Handle)
+            If Not IsExpanded(g) Then Return
+            For Each c In g.Children
+                If c < 0 Then AddVisible(_groups(c)) Else _hostEntries.Add(c)
+            Next
+        End Sub
+
+        Private Function IsExpanded(g As GroupInfo) As Boolean
+            If _expandedPaths.Contains(g.Path) Then Return True
+            If _collapsedPaths.Contains(g.Path) Then Return False
+            Return _expandAll OrElse GroupsExpandedByDefault
+        End Function
+
+        Friend Sub SetExpanded(groupHandle As Integer, expanded As Boolean)
+            Dim g As GroupInfo = Nothing
+            If Not _groups.TryGetValue(groupHandle, g) Then Return
+            If expanded Then
+                _collapsedPaths.Remove(g.Path) : _expandedPaths.Add(g.Path)
+            Else
+                _expandedPaths.Remove(g.Path) : _collapsedPaths.Add(g.Path)
+            End If
+            BuildHostEntries()
+            ApplyToHost()
+        End Sub
+
+        Friend Sub ExpandGroups()
+            _expandAll = True
+            _collapsedPaths.Clear()
+            EnsureRows()
+            BuildHostEntries()
+            ApplyToHost()
+        End Sub
+
+        Friend Function GroupOf(rowHandle As Integer) As GroupInfo
+            Dim g As GroupInfo = Nothing
+            EnsureRows()
+            _groups.TryGetValue(rowHandle, g)
+            Return g
+        End Function
+
+        Friend Function GroupedColumnCount() As Integer
+            Return _columns.Where(Function(x) x.GroupIndexValue >= 0).Count()
+        End Function
+
+        Friend Function GroupSummaryValues(g As GroupInfo) As Hashtable
+            Dim t As New Hashtable
+            For Each item In GroupSummaryItems()
+                t(item) = CalcSummary(item, item.EffectiveField(), Enumerable.Range(g.FirstData, g.DataCount))
+            Next
+            Return t
+        End Function
+
+        Private Function GroupText(g As GroupInfo) As String
+            Dim fmt = If(String.IsNullOrEmpty(g.Column.GroupFormat.FormatString), g.Column.DisplayFormat, g.Column.GroupFormat)
+            Dim text = g.Column.GetTextCaption() & ": " & fmt.Format(g.Value)
+            Dim sums As New List(Of String)
+            Dim values = GroupSummaryValues(g)
+            For Each item In GroupSummaryItems()
+                If item.SummaryType = DevExpress.Data.SummaryItemType.None Then Continue For
+                sums.Add(item.GetDisplayText(values(item), False))
+            Next
+            If sums.Count > 0 Then text &= " (" & String.Join(", ", sums) & ")"
+            Return text
+        End Function
+
+        ' Opens the groups above a data row so the grid shows it.
+        Private Sub EnsureShown(rowHandle As Integer)
+            If rowHandle < 0 OrElse _groups.Count = 0 OrElse _hostRowOf.ContainsKey(rowHandle) Then Return
+            For Each g In _groups.Values
+                If rowHandle >= g.FirstData AndAlso rowHandle < g.FirstData + g.DataCount Then
+                    _collapsedPaths.Remove(g.Path) : _expandedPaths.Add(g.Path)
+                End If
+            Next
+            BuildHostEntries()
+            ApplyToHost()
+        End Sub
+
+        Private Function HostRowOf(rowHandle As Integer) As Integer
+            Dim r As Integer
+            If _hostRowOf.TryGetValue(rowHandle, r) Then Return r
+            Return -1
+        End Function
 
         Private Function SortColumns() As List(Of GridColumnSortInfo)
             Dim result As New List(Of GridColumnSortInfo)
@@ -435,6 +609,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                     Return
                 ElseIf value = GridControl.NewItemRowHandle OrElse value = GridControl.InvalidRowHandle Then
                     Return
+                ElseIf _groups.ContainsKey(value) Then
                 ElseIf _rows.Count = 0 Then
                     Return
                 Else
@@ -449,7 +624,10 @@ Namespace DevExpress.XtraGrid.Views.Base
             _prevFocused = _focused
             _focused = handle
             _focusedKey = If(handle >= 0 AndAlso handle < _rows.Count, KeyOf(_rows(handle)), Nothing)
-            If pushToHost Then PushFocusToHost()
+            If pushToHost Then
+                EnsureShown(handle)
+                PushFocusToHost()
+            End If
             RaiseFocusChanged()
         End Sub
 
@@ -467,6 +645,12 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Dim c = ColumnOf(column)
                 Dim v As String = Nothing
                 If c IsNot Nothing AndAlso _filter.Values.TryGetValue(c, v) Then Return v
+                Return Nothing
+            End If
+            If rowHandle < 0 Then
+                ' a group row has the value of its own column
+                Dim g = GroupOf(rowHandle)
+                If g IsNot Nothing AndAlso String.Equals(g.Column.FieldName, FieldOf(column), StringComparison.OrdinalIgnoreCase) Then Return g.Value
                 Return Nothing
             End If
             Dim item = ItemAt(rowHandle)
@@ -617,8 +801,9 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Sub MakeRowVisible(rowHandle As Integer)
             Dim h = _attachedHost
             If h Is Nothing OrElse Not IsValidRowHandle(rowHandle) Then Return
-            Dim r = rowHandle
-            If r < h.RowCount AndAlso Not h.Rows(r).Displayed Then
+            EnsureShown(rowHandle)
+            Dim r = HostRowOf(rowHandle)
+            If r >= 0 AndAlso r < h.RowCount AndAlso Not h.Rows(r).Displayed Then
                 Try
                     h.FirstDisplayedScrollingRowIndex = r
                 Catch ex As InvalidOperationException
@@ -776,7 +961,22 @@ Namespace DevExpress.XtraGrid.Views.Base
             If SortLock = 0 Then OnSortChanged()
         End Sub
 
+        ' A group count set before the sorting it applies to (as a designer does) waits for that sorting.
+        Friend PendingGroupCount As Integer = -1
+
+        Friend Sub ApplyPendingGroupCount()
+            If PendingGroupCount < 0 OrElse _sortInfo.Count < PendingGroupCount Then Return
+            For Each c In _columns
+                c.GroupIndexValue = -1
+            Next
+            For k = 0 To PendingGroupCount - 1
+                _sortInfo(k).Column.GroupIndexValue = k
+            Next
+            PendingGroupCount = -1
+        End Sub
+
         Friend Sub OnSortChanged()
+            ApplyPendingGroupCount()
             If SortLock > 0 Then Return
             _dirty = True
             RefreshView()
@@ -968,15 +1168,15 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         ' ---- the DataGridView ----
         Private Function HandleOfHostRow(r As Integer) As Integer
-            If r < 0 Then Return GridControl.InvalidRowHandle
-            Return r
+            If r < 0 OrElse r >= _hostEntries.Count Then Return GridControl.InvalidRowHandle
+            Return _hostEntries(r)
         End Function
 
         Private Sub InvalidateHostRow(rowHandle As Integer)
             Dim h = _attachedHost
             If h Is Nothing OrElse _syncing Then Return
-            Dim r = rowHandle
-            If rowHandle >= 0 AndAlso r < h.RowCount Then h.InvalidateRow(r)
+            Dim r = HostRowOf(rowHandle)
+            If r >= 0 AndAlso r < h.RowCount Then h.InvalidateRow(r)
         End Sub
 
         Private Sub PostRefresh()
@@ -1031,6 +1231,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                                      UpdateFilterStrip()
                                  End Sub
             AddHandler h.Enter, AddressOf Host_Enter
+            AddHandler h.RowPostPaint, AddressOf Host_RowPostPaint
             OnDataSourceChanged()
         End Sub
 
@@ -1040,11 +1241,26 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Friend Overrides Sub OnHostKeyDown(e As KeyEventArgs)
             RaiseEvent KeyDown(Me, e)
+            If Not e.Handled AndAlso _groups.ContainsKey(_focused) Then
+                Select Case e.KeyCode
+                    Case Keys.Right, Keys.Add : SetExpanded(_focused, True) : e.Handled = True
+                    Case Keys.Left, Keys.Subtract : SetExpanded(_focused, False) : e.Handled = True
+                End Select
+            End If
         End Sub
 
         Private Function IsCheckColumn(c As GridColumn) As Boolean
             If c.ColumnEdit IsNot Nothing AndAlso c.ColumnEdit.GetType().Name = "RepositoryItemCheckEdit" Then Return True
             Return c.ColumnType Is GetType(Boolean)
+        End Function
+
+        ' The columns the grid shows: the visible ones, grouped ones only where the view shows them.
+        Private Function DisplayColumns() As List(Of GridColumn)
+            Return VisibleColumnList().Where(Function(c) ShowGroupedColumnsOn OrElse c.GroupIndexValue < 0).ToList()
+        End Function
+
+        Private Function HostSignature() As String
+            Return String.Join("|", DisplayColumns().Select(Function(c) c.FieldName & ":" & c.GetTextCaption() & ":" & c.Width & ":" & IsCheckColumn(c))) & "|" & (CheckBoxSelectOn AndAlso MultiSelectOn)
         End Function
 
         Friend Overrides Sub ApplyToHost()
@@ -1053,9 +1269,9 @@ Namespace DevExpress.XtraGrid.Views.Base
             _syncing = True
             Try
                 EnsureRows()
-                Dim vis = VisibleColumnList()
+                Dim vis = DisplayColumns()
                 Dim sel = CheckBoxSelectOn AndAlso MultiSelectOn
-                Dim sig = String.Join("|", vis.Select(Function(c) c.FieldName & ":" & c.GetTextCaption() & ":" & c.Width & ":" & IsCheckColumn(c))) & "|" & sel
+                Dim sig = HostSignature()
                 If sig <> _hostSignature Then
                     _hostSignature = sig
                     h.RowCount = 0
@@ -1080,7 +1296,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 End If
                 h.RowHeadersVisible = IndicatorOn
                 h.MultiSelect = MultiSelectOn AndAlso Not sel
-                Dim wanted = _rows.Count
+                Dim wanted = _hostEntries.Count
                 If h.RowCount <> wanted Then
                     If h.Columns.Count > 0 Then h.RowCount = wanted Else h.RowCount = 0
                 End If
@@ -1104,8 +1320,8 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private Sub PushFocusToHost()
             Dim h = _attachedHost
             If h Is Nothing OrElse h.Columns.Count = 0 Then Return
-            Dim r = _focused
-            If _focused < 0 OrElse r < 0 OrElse r >= h.RowCount Then Return
+            Dim r = HostRowOf(_focused)
+            If r < 0 OrElse r >= h.RowCount Then Return
             Dim was = _syncing
             _syncing = True
             Try
@@ -1128,9 +1344,9 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim was = _syncing
             _syncing = True
             Try
-                Dim off = 0
-                For r = off To h.RowCount - 1
-                    Dim s = _selected.Contains(KeyOf(_rows(r - off)))
+                For r = 0 To h.RowCount - 1
+                    Dim hd = HandleOfHostRow(r)
+                    Dim s = hd >= 0 AndAlso _selected.Contains(KeyOf(_rows(hd)))
                     If h.Rows(r).Selected <> s Then h.Rows(r).Selected = s
                 Next
             Finally
@@ -1156,7 +1372,9 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private Sub Host_CellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs)
             Dim c = If(e.ColumnIndex >= 0 AndAlso e.ColumnIndex < _hostCols.Count, _hostCols(e.ColumnIndex), Nothing)
             Dim handle = HandleOfHostRow(e.RowIndex)
-            If c Is Nothing Then
+            If handle < 0 Then
+                e.Cancel = True
+            ElseIf c Is Nothing Then
                 e.Cancel = False
             Else
                 e.Cancel = Not (IsEditable AndAlso c.OptionsColumn.AllowEdit AndAlso Not c.OptionsColumn.ReadOnly)
@@ -1218,9 +1436,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim h = _attachedHost
             If h Is Nothing OrElse Not h.MultiSelect Then Return
             _selected.Clear()
-            Dim off = 0
             For Each r As DataGridViewRow In h.SelectedRows
-                Dim hd = r.Index - off
+                Dim hd = HandleOfHostRow(r.Index)
                 If hd >= 0 AndAlso hd < _rows.Count Then _selected.Add(KeyOf(_rows(hd)))
             Next
             RaiseEvent SelectionChanged(Me, New DevExpress.Data.SelectionChangedEventArgs(CollectionChangeAction.Refresh, _focused))
@@ -1230,6 +1447,9 @@ Namespace DevExpress.XtraGrid.Views.Base
             If e.RowIndex < 0 Then Return
             Dim handle = HandleOfHostRow(e.RowIndex)
             Dim h = _attachedHost
+            If handle < 0 AndAlso _groups.ContainsKey(handle) AndAlso e.Button = MouseButtons.Left AndAlso (clicks = 2 OrElse e.X < 20 + 16 * _groups(handle).Level) Then
+                SetExpanded(handle, Not IsExpanded(_groups(handle)))
+            End If
             Dim loc = GridControl.PointToClient(Control.MousePosition)
             RaiseEvent RowClick(Me, New DevExpress.XtraGrid.Views.Grid.RowClickEventArgs(New MouseEventArgs(e.Button, clicks, loc.X, loc.Y, e.Delta), handle))
         End Sub
@@ -1252,10 +1472,39 @@ Namespace DevExpress.XtraGrid.Views.Base
             If c Is Nothing Then Return
             _syncing = True
             c.Width = e.Column.Width
-            _hostSignature = String.Join("|", VisibleColumnList().Select(Function(x) x.FieldName & ":" & x.GetTextCaption() & ":" & x.Width & ":" & IsCheckColumn(x))) & "|" & (CheckBoxSelectOn AndAlso MultiSelectOn)
+            _hostSignature = HostSignature()
             _syncing = False
             UpdateFooter()
             UpdateFilterStrip()
+        End Sub
+
+        Private Sub Host_RowPostPaint(sender As Object, e As DataGridViewRowPostPaintEventArgs)
+            Dim handle = HandleOfHostRow(e.RowIndex)
+            Dim g As GroupInfo = Nothing
+            If handle >= 0 OrElse Not _groups.TryGetValue(handle, g) Then Return
+            Dim h = _attachedHost
+            Dim left = If(h.RowHeadersVisible, h.RowHeadersWidth, 0) - h.HorizontalScrollingOffset
+            Dim bounds = Rectangle.FromLTRB(left, e.RowBounds.Top, e.RowBounds.Right, e.RowBounds.Bottom - 1)
+            Dim indent = 16 * g.Level
+            Dim info As New GridGroupRowInfo With {.Bounds = bounds, .GroupText = GroupText(g), .Graphics = e.Graphics,
+                .ButtonBounds = New Rectangle(bounds.Left + indent + 4, bounds.Top + (bounds.Height - 9) \ 2, 9, 9)}
+            Dim a As New RowObjectCustomDrawEventArgs(handle, e.Graphics, bounds, info)
+            a.Appearance.BackColor = SystemColors.Control
+            a.Appearance.ForeColor = SystemColors.ControlText
+            a.Appearance.Font = h.Font
+            RaiseEvent CustomDrawGroupRow(Me, a)
+            If a.Handled Then Return
+            Dim selected = (e.State And DataGridViewElementStates.Selected) <> 0
+            Using b As New SolidBrush(If(selected, SystemColors.Highlight, a.Appearance.BackColor))
+                e.Graphics.FillRectangle(b, bounds)
+            End Using
+            Dim btn = info.ButtonBounds
+            e.Graphics.DrawRectangle(SystemPens.ControlDark, btn)
+            e.Graphics.DrawLine(SystemPens.ControlText, btn.Left + 2, btn.Top + 4, btn.Right - 2, btn.Top + 4)
+            If Not IsExpanded(g) Then e.Graphics.DrawLine(SystemPens.ControlText, btn.Left + 4, btn.Top + 2, btn.Left + 4, btn.Bottom - 2)
+            Dim textBounds = Rectangle.FromLTRB(btn.Right + 6, bounds.Top, bounds.Right, bounds.Bottom)
+            TextRenderer.DrawText(e.Graphics, info.GroupText, If(a.Appearance.Font, h.Font), textBounds,
+                                  If(selected, SystemColors.HighlightText, a.Appearance.ForeColor), TextFormatFlags.Left Or TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis)
         End Sub
 
         ' Back from the filter strip into the rows.
@@ -1366,6 +1615,12 @@ Namespace DevExpress.XtraGrid.Views.Base
                     a.Painter.DrawObject(info)
                     e.Handled = True
                 End If
+                Return
+            End If
+            If handle < 0 AndAlso _groups.ContainsKey(handle) Then
+                ' group rows are drawn whole after the row (RowPostPaint)
+                e.PaintBackground(e.ClipBounds, (e.State And DataGridViewElementStates.Selected) <> 0)
+                e.Handled = True
                 Return
             End If
             If handle < 0 OrElse e.ColumnIndex >= _hostCols.Count Then Return
@@ -1482,12 +1737,16 @@ Namespace DevExpress.XtraGrid.Views.Base
 
     Public Class CustomDrawObjectEventArgs
         Inherits EventArgs
-        Public ReadOnly Property Painter As New ObjectPainter
+        Public ReadOnly Property Painter As ObjectPainter = CreatePainter()
         Public ReadOnly Property Graphics As Graphics
         Public ReadOnly Property Cache As GraphicsCache
         Public ReadOnly Property Bounds As Rectangle
         Public Property Handled As Boolean
         Public ReadOnly Property Appearance As New AppearanceObjectEx
+        Friend Overridable Function CreatePainter() As ObjectPainter
+            Return New ObjectPainter
+        End Function
+
         Public Sub New(g As Graphics, bounds As Rectangle)
             Graphics = g
             Cache = If(g Is Nothing, Nothing, New GraphicsCache(g))
@@ -1524,6 +1783,9 @@ Namespace DevExpress.XtraGrid.Views.Base
         Inherits CustomDrawObjectEventArgs
         Public ReadOnly Property RowHandle As Integer
         Public ReadOnly Property Info As Object
+        Friend Overrides Function CreatePainter() As ObjectPainter
+            Return New GridGroupRowPainter
+        End Function
         Public Sub New(rowHandle As Integer, g As Graphics, bounds As Rectangle, info As Object)
             MyBase.New(g, bounds)
             Me.RowHandle = rowHandle

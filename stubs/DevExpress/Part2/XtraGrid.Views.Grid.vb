@@ -175,7 +175,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Public Event PopupMenuShowing(sender As Object, e As PopupMenuShowingEventArgs)
         Public Event InitNewRow(sender As Object, e As InitNewRowEventArgs)
-        Public Event CustomDrawGroupRow(sender As Object, e As RowObjectCustomDrawEventArgs)
 
         Friend Overrides ReadOnly Property IsEditable As Boolean
             Get
@@ -261,48 +260,73 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End If
         End Sub
 
-        ' ---- grouping: the stand-in sorts by the grouped columns and shows no group rows ----
+        ' ---- grouping ----
         Public Property GroupCount As Integer
             Get
+                If PendingGroupCount >= 0 Then Return PendingGroupCount
                 Return GroupedColumns.Count
             End Get
             Set(value As Integer)
-                Dim sorts = SortInfo.ToArray()
-                SortInfo.ClearAndAddRange(sorts, value)
+                PendingGroupCount = Math.Max(0, value)
+                OnSortChanged()
             End Set
         End Property
 
         Public Function IsGroupRow(rowHandle As Integer) As Boolean
-            Return False
+            Return GroupOf(rowHandle) IsNot Nothing
         End Function
 
+        ' The child (group or data row) of a group row at the index.
         Public Function GetChildRowHandle(rowHandle As Integer, childIndex As Integer) As Integer
-            If IsValidRowHandle(rowHandle) AndAlso childIndex = 0 Then Return rowHandle
-            Return GridControl.InvalidRowHandle
+            Dim g = GroupOf(rowHandle)
+            If g Is Nothing OrElse childIndex < 0 OrElse childIndex >= g.Children.Count Then Return GridControl.InvalidRowHandle
+            Return g.Children(childIndex)
         End Function
 
         Public Function GetChildRowCount(rowHandle As Integer) As Integer
-            Return 0
+            Dim g = GroupOf(rowHandle)
+            Return If(g Is Nothing, 0, g.Children.Count)
         End Function
 
         Public Function GetDataRowHandleByGroupRowHandle(rowHandle As Integer) As Integer
-            Return rowHandle
+            Dim g = GroupOf(rowHandle)
+            Return If(g Is Nothing, rowHandle, g.FirstData)
         End Function
 
         Public Function GetRowLevel(rowHandle As Integer) As Integer
-            Return 0
+            Dim g = GroupOf(rowHandle)
+            Return If(g Is Nothing, GroupedColumnCount(), g.Level)
         End Function
 
         Public Function GetGroupRowValue(rowHandle As Integer) As Object
-            Return Nothing
+            Dim g = GroupOf(rowHandle)
+            Return If(g Is Nothing, Nothing, g.Value)
         End Function
 
         Public Function GetGroupSummaryValues(rowHandle As Integer) As Hashtable
-            Return New Hashtable()
+            Dim g = GroupOf(rowHandle)
+            Return If(g Is Nothing, New Hashtable(), GroupSummaryValues(g))
         End Function
 
         Public Sub ExpandAllGroups()
+            ExpandGroups()
         End Sub
+
+        Friend Overrides ReadOnly Property ShowGroupedColumnsOn As Boolean
+            Get
+                Return OptionsView.ShowGroupedColumns
+            End Get
+        End Property
+
+        Friend Overrides ReadOnly Property GroupsExpandedByDefault As Boolean
+            Get
+                Return OptionsBehavior.AutoExpandAllGroups
+            End Get
+        End Property
+
+        Friend Overrides Function GroupSummaryItems() As IEnumerable(Of GridSummaryItem)
+            Return GroupSummary
+        End Function
 
         Public Sub BeginSummaryUpdate()
         End Sub
