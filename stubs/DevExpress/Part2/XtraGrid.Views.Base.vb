@@ -239,6 +239,13 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Return True
             End Get
         End Property
+        Friend Overridable ReadOnly Property NewItemRowOn As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+        Friend Overridable Sub OnInitNewRow(rowHandle As Integer)
+        End Sub
         Friend Overridable ReadOnly Property ShowGroupedColumnsOn As Boolean
             Get
                 Return True
@@ -369,7 +376,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             ' keep the focused row on the same record where it is still shown
             Dim newFocus = GridControl.InvalidRowHandle
             Dim sameGroup = If(focusedGroupPath Is Nothing, Nothing, _groups.Values.FirstOrDefault(Function(g) g.Path = focusedGroupPath))
-            If _focused = GridControl.AutoFilterRowHandle AndAlso FilterRowOn Then
+            If (_focused = GridControl.AutoFilterRowHandle AndAlso FilterRowOn) OrElse (_focused = GridControl.NewItemRowHandle AndAlso _hostRowOf.ContainsKey(_focused)) Then
                 newFocus = _focused
             ElseIf sameGroup IsNot Nothing Then
                 newFocus = sameGroup.Handle
@@ -436,6 +443,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                     AddVisible(g)
                 Next
             End If
+            If NewItemRowOn AndAlso _bindingList IsNot Nothing AndAlso _bindingList.AllowNew Then _hostEntries.Add(GridControl.NewItemRowHandle)
             _hostRowOf.Clear()
             For i = 0 To _hostEntries.Count - 1
                 _hostRowOf(_hostEntries(i)) = i
@@ -1372,7 +1380,9 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private Sub Host_CellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs)
             Dim c = If(e.ColumnIndex >= 0 AndAlso e.ColumnIndex < _hostCols.Count, _hostCols(e.ColumnIndex), Nothing)
             Dim handle = HandleOfHostRow(e.RowIndex)
-            If handle < 0 Then
+            If handle = GridControl.NewItemRowHandle Then
+                e.Cancel = c Is Nothing OrElse Not (IsEditable AndAlso c.OptionsColumn.AllowEdit AndAlso Not c.OptionsColumn.ReadOnly)
+            ElseIf handle < 0 Then
                 e.Cancel = True
             ElseIf c Is Nothing Then
                 e.Cancel = False
@@ -1399,6 +1409,11 @@ Namespace DevExpress.XtraGrid.Views.Base
             End If
             Dim value = e.Value
             If _editor IsNot Nothing Then _editor.EditValue = value
+            If handle = GridControl.NewItemRowHandle Then
+                ' the first value typed into the new item row adds a record
+                handle = AddNewItem()
+                If handle < 0 Then Return
+            End If
             Dim t = c.ColumnType
             If TypeOf value Is String AndAlso t IsNot GetType(String) AndAlso t IsNot GetType(Object) Then
                 Dim s = CStr(value).Trim()
@@ -1506,6 +1521,32 @@ Namespace DevExpress.XtraGrid.Views.Base
             TextRenderer.DrawText(e.Graphics, info.GroupText, If(a.Appearance.Font, h.Font), textBounds,
                                   If(selected, SystemColors.HighlightText, a.Appearance.ForeColor), TextFormatFlags.Left Or TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis)
         End Sub
+
+        ' Adds a record to the list (its InitNewRow comes first) and returns its row handle.
+        Private Function AddNewItem() As Integer
+            If _bindingList Is Nothing OrElse Not _bindingList.AllowNew Then Return GridControl.InvalidRowHandle
+            Dim item = _bindingList.AddNew()
+            Dim drv = TryCast(item, DataRowView)
+            If drv IsNot Nothing Then
+                Try
+                    drv.EndEdit()
+                Catch ex As Exception When TypeOf ex Is ConstraintException OrElse TypeOf ex Is NoNullAllowedException
+                End Try
+            ElseIf TypeOf _bindingList Is ICancelAddNew Then
+                CType(_bindingList, ICancelAddNew).EndNew(_list.IndexOf(item))
+            End If
+            _dirty = True
+            EnsureRows()
+            Dim key = KeyOf(item)
+            Dim h = _rows.FindIndex(Function(o) KeyOf(o) Is key)
+            If h < 0 Then Return GridControl.InvalidRowHandle
+            OnInitNewRow(h)
+            _attachedHost.BeginInvoke(New MethodInvoker(Sub()
+                                                            RefreshView()
+                                                            FocusedRowHandle = h
+                                                        End Sub))
+            Return h
+        End Function
 
         ' Back from the filter strip into the rows.
         Private Sub Host_Enter(sender As Object, e As EventArgs)

@@ -60,8 +60,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property [ReadOnly] As Boolean
         Public Property FocusLeaveOnTab As Boolean
         Public Property AutoExpandAllGroups As Boolean
-        Public Property AllowAddRows As DevExpress.Utils.DefaultBoolean
-        Public Property AllowDeleteRows As DevExpress.Utils.DefaultBoolean
+        Public Property AllowAddRows As DevExpress.Utils.DefaultBoolean = DevExpress.Utils.DefaultBoolean.True
+        Public Property AllowDeleteRows As DevExpress.Utils.DefaultBoolean = DevExpress.Utils.DefaultBoolean.True
         Public Property AlignGroupSummaryInGroupRow As DevExpress.Utils.DefaultBoolean
         Public Property AutoPopulateColumns As Boolean = True
         Public Property AllowPixelScrolling As DevExpress.Utils.DefaultBoolean
@@ -310,6 +310,16 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Public Sub ExpandAllGroups()
             ExpandGroups()
+        End Sub
+
+        Friend Overrides ReadOnly Property NewItemRowOn As Boolean
+            Get
+                Return OptionsView.NewItemRowPosition = NewItemRowPosition.Bottom AndAlso IsEditable AndAlso OptionsBehavior.AllowAddRows <> DevExpress.Utils.DefaultBoolean.False
+            End Get
+        End Property
+
+        Friend Overrides Sub OnInitNewRow(rowHandle As Integer)
+            RaiseEvent InitNewRow(Me, New InitNewRowEventArgs(rowHandle))
         End Sub
 
         Friend Overrides ReadOnly Property ShowGroupedColumnsOn As Boolean
