@@ -1224,6 +1224,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler h.CellMouseDoubleClick, Sub(s, e) Host_CellMouse(e, 2)
             AddHandler h.ColumnHeaderMouseClick, AddressOf Host_ColumnHeaderMouseClick
             AddHandler h.ColumnWidthChanged, AddressOf Host_ColumnWidthChanged
+            AddHandler h.ColumnDisplayIndexChanged, AddressOf Host_ColumnDisplayIndexChanged
             AddHandler h.CellFormatting, AddressOf Host_CellFormatting
             AddHandler h.CellPainting, AddressOf Host_CellPainting
             AddHandler h.MouseDown, Sub(s, e) RaiseEvent MouseDown(Me, e)
@@ -1624,6 +1625,29 @@ Namespace DevExpress.XtraGrid.Views.Base
                 e.Handled = True
                 _attachedHost.Focus()
             End If
+        End Sub
+
+        ' A person dragged a column header: the columns take the new order as their visible indexes.
+        Private Sub Host_ColumnDisplayIndexChanged(sender As Object, e As DataGridViewColumnEventArgs)
+            If _syncing Then Return
+            Dim h = _attachedHost
+            _syncing = True
+            Try
+                Dim ordered = h.Columns.Cast(Of DataGridViewColumn)().OrderBy(Function(x) x.DisplayIndex).ToList()
+                Dim i = 0
+                For Each dc In ordered
+                    If dc.Index >= _hostCols.Count Then Continue For
+                    Dim c = _hostCols(dc.Index)
+                    If c Is Nothing Then Continue For
+                    c.VisibleIndex = i
+                    i += 1
+                Next
+                _hostSignature = HostSignature()
+            Finally
+                _syncing = False
+            End Try
+            UpdateFooter()
+            UpdateFilterStrip()
         End Sub
 
         Private Sub Host_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)

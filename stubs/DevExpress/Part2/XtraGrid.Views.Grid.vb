@@ -233,6 +233,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If Not Appearance.Empty.BackColor.IsEmpty Then h.BackgroundColor = Appearance.Empty.BackColor
             h.ColumnHeadersVisible = OptionsView.ShowColumnHeaders
             h.AllowUserToResizeColumns = OptionsCustomization.AllowColumnResizing
+            h.AllowUserToOrderColumns = OptionsCustomization.AllowColumnMoving
             If IndicatorWidth > 0 Then h.RowHeadersWidth = IndicatorWidth
             h.AutoSizeColumnsMode = If(OptionsView.ColumnAutoWidth, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
             h.CellBorderStyle = If(OptionsView.ShowHorizontalLines = DevExpress.Utils.DefaultBoolean.False, DataGridViewCellBorderStyle.None, DataGridViewCellBorderStyle.Single)
