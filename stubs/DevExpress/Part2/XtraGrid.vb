@@ -186,6 +186,16 @@ Namespace DevExpress.XtraGrid
 
         Friend Owner As GridControl
 
+        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+            ' Enter goes to the view's KeyDown and leaves the focused row where it is
+            If e.KeyCode = Keys.Enter AndAlso Not IsCurrentCellInEditMode Then
+                Owner.OnHostKeyDown(e)
+                e.Handled = True
+                Return
+            End If
+            MyBase.OnKeyDown(e)
+        End Sub
+
         Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
             ' Enter and Escape reach the view's KeyDown as keys of the grid; Enter does not move to the next row.
             Dim key = keyData And Keys.KeyCode
