@@ -140,7 +140,12 @@ Namespace DevExpress.XtraGrid.Columns
                 Return _visibleIndex
             End Get
             Set(value As Integer)
-                _visibleIndex = If(value < 0, -1, value)
+                If value >= 0 AndAlso OwnerView IsNot Nothing AndAlso Not OwnerView.Initializing Then
+                    ' at run time the column moves to that place and the others make room
+                    OwnerView.PlaceColumn(Me, value)
+                Else
+                    _visibleIndex = If(value < 0, -1, value)
+                End If
                 Changed()
             End Set
         End Property
@@ -171,6 +176,10 @@ Namespace DevExpress.XtraGrid.Columns
                 Changed()
             End Set
         End Property
+
+        Friend Sub SetVisibleIndexRaw(value As Integer)
+            _visibleIndex = value
+        End Sub
 
         Public ReadOnly Property VisibleWidth As Integer
             Get

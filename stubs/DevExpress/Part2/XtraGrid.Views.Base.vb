@@ -74,10 +74,15 @@ Namespace DevExpress.XtraGrid.Views.Base
         Friend Overridable Sub OnHostKeyDown(e As KeyEventArgs)
         End Sub
 
+        ' While a designer initializes the view, column indexes are taken as given.
+        Friend Initializing As Boolean
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            Initializing = True
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            Initializing = False
         End Sub
     End Class
 
@@ -924,6 +929,14 @@ Namespace DevExpress.XtraGrid.Views.Base
             End Get
         End Property
 
+        Friend Sub PlaceColumn(column As GridColumn, index As Integer)
+            Dim order = VisibleColumnList().Where(Function(c) c IsNot column).ToList()
+            order.Insert(Math.Max(0, Math.Min(index, order.Count)), column)
+            For i = 0 To order.Count - 1
+                order(i).SetVisibleIndexRaw(i)
+            Next
+        End Sub
+
         Friend Function VisibleColumnList() As List(Of GridColumn)
             Return _columns.Where(Function(c) c.Visible).OrderBy(Function(c) c.VisibleIndex).ToList()
         End Function
@@ -1092,7 +1105,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Dim c = _columns.FirstOrDefault(Function(x) Not String.IsNullOrEmpty(name) AndAlso x.Name = name)
                 If c Is Nothing Then c = _columns.FirstOrDefault(Function(x) x.FieldName = field)
                 If c Is Nothing Then Continue For
-                c.VisibleIndex = CInt(el.Attribute("VisibleIndex"))
+                c.SetVisibleIndexRaw(CInt(el.Attribute("VisibleIndex")))
                 c.Width = CInt(el.Attribute("Width"))
                 c.GroupIndexValue = CInt(el.Attribute("GroupIndex"))
                 Dim si = CInt(el.Attribute("SortIndex"))
@@ -1100,6 +1113,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Next
             _sortInfo.Clear()
             _sortInfo.AddRange(sorts.OrderBy(Function(t) t.Item1).Select(Function(t) t.Item2).ToArray())
+            OnColumnsChanged()
             EndSort()
         End Sub
 
