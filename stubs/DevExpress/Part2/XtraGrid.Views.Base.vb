@@ -1310,6 +1310,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                         dc.Name = c.Name
                         dc.MinimumWidth = Math.Max(2, Math.Min(c.MinWidth, c.Width))
                         dc.Width = Math.Max(dc.MinimumWidth, c.Width)
+                        dc.FillWeight = Math.Max(1, Math.Min(c.Width, 1000))
                         dc.SortMode = DataGridViewColumnSortMode.Programmatic
                         c.AppearanceCell.ApplyTo(dc.DefaultCellStyle)
                         c.AppearanceHeader.ApplyTo(dc.HeaderCell.Style)
