@@ -1,5 +1,5 @@
-' Stand-in for the DevExpress printing document: the pages a report or link lays out, drawn on a Graphics
-' (preview, printer) or written to PDF (PDFsharp) and CSV/XML spreadsheet files. Positions are in points.
+' Stand-in for the DevExpress printing document: the pages a report or link lays out, drawn on a Graphics (preview window,
+' printer) or written to PDF (PDFsharp) and CSV/XML spreadsheet files. Positions are in points.
 Imports System.Drawing.Drawing2D
 Imports System.Drawing.Printing
 Imports System.Xml.Linq
@@ -92,39 +92,40 @@ Namespace DevExpress.XtraPrinting
             Return f
         End Function
 
-        ''' <summary>Draws a page on a Graphics whose unit is the point.</summary>
-        Public Sub DrawPage(g As Graphics, ps As PrintingSystem, index As Integer, p As Page)
+        ''' <summary>Draws a page on a Graphics in pixels: a point is scale pixels, the page's corner at (x0, y0).</summary>
+        Public Sub DrawPage(g As Graphics, ps As PrintingSystem, index As Integer, p As Page, scale As Single, x0 As Single, y0 As Single)
+            Dim toPx = Function(r As RectangleF) New RectangleF(x0 + r.X * scale, y0 + r.Y * scale, r.Width * scale, r.Height * scale)
             For Each it In p.Items
                 Select Case it.Kind
                     Case ItemKind.Line
-                        Using pen As New Pen(it.ForeColor, it.LineWidth) With {.DashStyle = it.DashStyle}
-                            g.DrawLine(pen, it.LineFrom, it.LineTo)
+                        Using pen As New Pen(it.ForeColor, it.LineWidth * scale) With {.DashStyle = it.DashStyle}
+                            g.DrawLine(pen, x0 + it.LineFrom.X * scale, y0 + it.LineFrom.Y * scale, x0 + it.LineTo.X * scale, y0 + it.LineTo.Y * scale)
                         End Using
                     Case ItemKind.Image
-                        If it.Image IsNot Nothing Then g.DrawImage(it.Image, ImageRect(it))
-                        DrawBorders(g, it)
+                        If it.Image IsNot Nothing Then g.DrawImage(it.Image, toPx(ImageRect(it)))
+                        DrawBorders(g, it, toPx(it.Bounds), scale)
                     Case Else
                         If it.BackColor.A > 0 Then
                             Using b As New SolidBrush(it.BackColor)
-                                g.FillRectangle(b, it.Bounds)
+                                g.FillRectangle(b, toPx(it.Bounds))
                             End Using
                         End If
                         Dim text = PageText(ps, index, p, it)
                         If Not String.IsNullOrEmpty(text) Then
-                            Dim r As New RectangleF(it.Bounds.X + it.PadLeft, it.Bounds.Y + it.PadTop, it.Bounds.Width - it.PadLeft - it.PadRight, it.Bounds.Height - it.PadTop - it.PadBottom)
-                            Using b As New SolidBrush(it.ForeColor), f = StringFormatFor(it.Alignment, it.WordWrap)
-                                g.DrawString(text, it.Font, b, r, f)
+                            Dim r = toPx(New RectangleF(it.Bounds.X + it.PadLeft, it.Bounds.Y + it.PadTop, it.Bounds.Width - it.PadLeft - it.PadRight, it.Bounds.Height - it.PadTop - it.PadBottom))
+                            Using b As New SolidBrush(it.ForeColor), f = StringFormatFor(it.Alignment, it.WordWrap),
+                                  font As New Font(it.Font.FontFamily, it.Font.SizeInPoints * scale, it.Font.Style, GraphicsUnit.Pixel)
+                                g.DrawString(text, font, b, r, f)
                             End Using
                         End If
-                        DrawBorders(g, it)
+                        DrawBorders(g, it, toPx(it.Bounds), scale)
                 End Select
             Next
         End Sub
 
-        Private Sub DrawBorders(g As Graphics, it As PageItem)
+        Private Sub DrawBorders(g As Graphics, it As PageItem, r As RectangleF, scale As Single)
             If it.Borders = BorderSide.None Then Return
-            Dim r = it.Bounds
-            Using pen As New Pen(it.BorderColor, it.BorderWidth) With {.DashStyle = it.DashStyle}
+            Using pen As New Pen(it.BorderColor, it.BorderWidth * scale) With {.DashStyle = it.DashStyle}
                 If (it.Borders And BorderSide.Left) <> 0 Then g.DrawLine(pen, r.Left, r.Top, r.Left, r.Bottom)
                 If (it.Borders And BorderSide.Top) <> 0 Then g.DrawLine(pen, r.Left, r.Top, r.Right, r.Top)
                 If (it.Borders And BorderSide.Right) <> 0 Then g.DrawLine(pen, r.Right, r.Top, r.Right, r.Bottom)
@@ -165,20 +166,19 @@ Namespace DevExpress.XtraPrinting
             AddHandler doc.PrintPage,
                 Sub(sender As Object, e As PrintPageEventArgs)
                     If index >= pages.Count Then e.HasMorePages = False : Return
-                    e.Graphics.PageUnit = GraphicsUnit.Point
-                    DrawPage(e.Graphics, ps, index, pages(index))
+                    e.Graphics.PageUnit = GraphicsUnit.Pixel
+                    DrawPage(e.Graphics, ps, index, pages(index), e.Graphics.DpiX / 72.0!, 0, 0)
                     index += 1
                     e.HasMorePages = index < pages.Count
                 End Sub
             Return doc
         End Function
 
-        ''' <summary>Shows the pages in a print preview window; modeless unless asked for a dialog.</summary>
-        Public Function ShowPreview(ps As PrintingSystem, modal As Boolean) As PrintPreviewDialog
-            Dim dlg As New PrintPreviewDialog With {.Document = CreatePrintDocument(ps), .Width = 900, .Height = 700}
-            If ps.ExportOptions.PrintPreview.DefaultFileName <> "" Then dlg.Text = ps.ExportOptions.PrintPreview.DefaultFileName
-            If modal Then dlg.ShowDialog() Else dlg.Show()
-            Return dlg
+        ''' <summary>Shows the pages in a preview window; modeless unless asked for a dialog.</summary>
+        Public Function ShowPreview(ps As PrintingSystem, modal As Boolean) As Form
+            Dim f As New PreviewForm(ps)
+            If modal Then f.ShowDialog() Else f.Show()
+            Return f
         End Function
 
         ''' <summary>Splits text into the lines that fit a width, at spaces and line breaks.</summary>
@@ -203,20 +203,85 @@ Namespace DevExpress.XtraPrinting
 
         Private ReadOnly Measurer As Graphics = CreateMeasurer()
         Private Function CreateMeasurer() As Graphics
-            Dim g = Graphics.FromImage(New Bitmap(1, 1))
-            g.PageUnit = GraphicsUnit.Point
-            Return g
+            Return Graphics.FromImage(New Bitmap(1, 1))
         End Function
 
         ''' <summary>Height in points that a text needs at a width in points.</summary>
         Public Function MeasureHeight(text As String, font As Font, width As Single, wrap As Boolean) As Single
             SyncLock Measurer
                 Using f = StringFormatFor(TextAlignment.TopLeft, wrap)
-                    Return Measurer.MeasureString(text, font, New SizeF(Math.Max(1, width), 100000), f).Height
+                    Dim k = Measurer.DpiX / 72.0!
+                    Using px As New Font(font.FontFamily, font.SizeInPoints * k, font.Style, GraphicsUnit.Pixel)
+                        Return Measurer.MeasureString(text, px, New SizeF(Math.Max(1, width * k), 100000), f).Height / k
+                    End Using
                 End Using
             End SyncLock
         End Function
     End Module
+
+    ''' <summary>A window that shows the pages one under the other, with Print and PDF export buttons.</summary>
+    Friend Class PreviewForm
+        Inherits Form
+
+        Public Sub New(ps As PrintingSystem)
+            Text = If(String.IsNullOrEmpty(ps.ExportOptions.PrintPreview.DefaultFileName), "Preview", ps.ExportOptions.PrintPreview.DefaultFileName)
+            Size = New Size(900, 700)
+            Dim bar As New ToolStrip
+            bar.Items.Add("Print", Nothing, Sub()
+                                                Try
+                                                    ps.Print()
+                                                Catch ex As Exception
+                                                    MessageBox.Show(ex.Message)
+                                                End Try
+                                            End Sub)
+            bar.Items.Add("PDF", Nothing, Sub()
+                                              Using dlg As New SaveFileDialog With {.Filter = "PDF (*.pdf)|*.pdf", .FileName = Text & ".pdf"}
+                                                  If dlg.ShowDialog() = DialogResult.OK Then PdfWriter.Write(ps, dlg.FileName)
+                                              End Using
+                                          End Sub)
+            Controls.Add(New PagesView(ps) With {.Dock = DockStyle.Fill})
+            Controls.Add(bar)
+        End Sub
+    End Class
+
+    ''' <summary>Paints the pages that are in view, scrolled.</summary>
+    Friend Class PagesView
+        Inherits Panel
+        Private Const Gap As Integer = 12
+        Private ReadOnly _ps As PrintingSystem
+        Private ReadOnly _pages As PageList
+
+        Public Sub New(ps As PrintingSystem)
+            _ps = ps
+            _pages = If(ps.Document, New PageList)
+            DoubleBuffered = True
+            AutoScroll = True
+            BackColor = Color.Gray
+            Dim w = _pages.Select(Function(p) Px(p.Width)).DefaultIfEmpty(0).Max()
+            AutoScrollMinSize = New Size(w + 2 * Gap, _pages.Sum(Function(p) Px(p.Height) + Gap) + Gap)
+        End Sub
+
+        Private Shared Function Px(points As Single) As Integer
+            Return CInt(points * 96 / 72)
+        End Function
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            Dim top = Gap + AutoScrollPosition.Y
+            For i = 0 To _pages.Count - 1
+                Dim p = _pages(i)
+                Dim r As New Rectangle(Gap + AutoScrollPosition.X, top, Px(p.Width), Px(p.Height))
+                If r.IntersectsWith(e.ClipRectangle) Then
+                    e.Graphics.FillRectangle(Brushes.White, r)
+                    Dim state = e.Graphics.Save()
+                    e.Graphics.SetClip(r)
+                    PageRenderer.DrawPage(e.Graphics, _ps, i, p, 96.0! / 72.0!, r.X, r.Y)
+                    e.Graphics.Restore(state)
+                End If
+                top += r.Height + Gap
+            Next
+        End Sub
+    End Class
 
     ''' <summary>Rows and column headers of a printed control, as texts.</summary>
     Friend Class ComponentTable
@@ -225,7 +290,7 @@ Namespace DevExpress.XtraPrinting
         Public Rows As New List(Of List(Of String))
         Public Plain As Boolean
 
-        ''' <summary>The visible columns and rows of a grid's view (by its own members, late bound), or else of its data source.</summary>
+        ''' <summary>The visible columns and rows of a grid's main view (its members, late bound), or else the table of its data source.</summary>
         Public Shared Function FromComponent(component As Object) As ComponentTable
             Dim t As New ComponentTable
             If component Is Nothing Then Return t
@@ -236,14 +301,13 @@ Namespace DevExpress.XtraPrinting
                     cols.Add(c)
                 Next
                 For Each c In cols
-                    t.Headers.Add(CStr(c.GetCaption()))
-                    t.Widths.Add(CSng(c.VisibleWidth))
+                    t.Headers.Add(If(CStr(c.Caption) <> "", CStr(c.Caption), CStr(c.FieldName)))
+                    t.Widths.Add(Math.Max(1.0!, CSng(c.VisibleWidth)))
                 Next
                 For r As Integer = 0 To CInt(view.RowCount) - 1
-                    Dim handle As Integer = CInt(view.GetVisibleRowHandle(r))
                     Dim cells As New List(Of String)
                     For Each c In cols
-                        cells.Add(CStr(view.GetRowCellDisplayText(handle, c)))
+                        cells.Add(CStr(view.GetRowCellDisplayText(r, c)))
                     Next
                     t.Rows.Add(cells)
                 Next

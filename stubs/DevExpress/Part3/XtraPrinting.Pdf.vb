@@ -89,6 +89,8 @@ Namespace DevExpress.XtraPrinting
             If sf.LineAlignment = StringAlignment.Center Then y = r.Y + (r.Height - lineH * lines.Count) / 2
             If sf.LineAlignment = StringAlignment.Far Then y = r.Bottom - lineH * lines.Count
             Dim brush As New XSolidBrush(ToXColor(it.ForeColor))
+            Dim state = g.Save()
+            g.IntersectClip(New XRect(it.Bounds.X, it.Bounds.Y, Math.Max(0, it.Bounds.Width), Math.Max(0, it.Bounds.Height)))
             For Each line In lines
                 Dim w = CSng(g.MeasureString(line, font).Width)
                 Dim x As Single = r.X
@@ -97,6 +99,7 @@ Namespace DevExpress.XtraPrinting
                 g.DrawString(line, font, brush, x, y, XStringFormats.TopLeft)
                 y += lineH
             Next
+            g.Restore(state)
         End Sub
     End Module
 

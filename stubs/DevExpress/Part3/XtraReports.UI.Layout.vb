@@ -39,6 +39,7 @@ Namespace DevExpress.XtraReports.UI
         Private ReadOnly repeating As New List(Of GroupHeaderBand)
         Private ReadOnly runKeys As New Dictionary(Of Band, Integer)
         Private ReadOnly entries As New Dictionary(Of Band, Integer)
+        Private cancelled As New HashSet(Of XRControl)
         ' multi-column detail: current column, top and height of the current line of columns
         Private colIndex As Integer, colTop, colHeight As Single
 
@@ -230,8 +231,6 @@ Namespace DevExpress.XtraReports.UI
                         If g.RepeatEveryPage Then repeating.Add(g)
                     Next
                 End If
-                If lvl.PageFirst < 0 Then lvl.PageFirst = i
-                lvl.PageLast = i
                 PrintBand(detail)
                 For Each d In details
                     If d.Visible Then
@@ -347,6 +346,13 @@ Namespace DevExpress.XtraReports.UI
                 Place(items, 0, y)
                 y += h
             End If
+            If TypeOf b Is DetailBand Then
+                Dim lvl = levels.LastOrDefault(Function(l) l.Owner Is b.Parent)
+                If lvl IsNot Nothing Then
+                    If lvl.PageFirst < 0 Then lvl.PageFirst = lvl.Index
+                    lvl.PageLast = lvl.Index
+                End If
+            End If
             b.OnAfterPrint()
             If breakPending OrElse b.PageBreak = PageBreak.AfterBand OrElse (b.PageBreak = PageBreak.AfterBandExceptLastEntry AndAlso Not lastEntry) Then
                 breakPending = False
@@ -381,6 +387,12 @@ Namespace DevExpress.XtraReports.UI
             For Each c In b.Controls
                 Evaluate(c, b)
             Next
+            ' every control's BeforePrint runs before any is drawn, so a handler may change another control's text
+            Dim saved = cancelled
+            cancelled = New HashSet(Of XRControl)
+            For Each c In b.Controls.ToList()
+                RaiseBeforePrint(c)
+            Next
             If b.BackColor.A > 0 Then items.Add(New PageItem With {.Kind = ItemKind.Box, .Bounds = New RectangleF(0, 0, (pageW - mL - mR) * k, b.HeightF * k), .BackColor = b.BackColor, .RowKey = rowKey})
             Dim placed As New List(Of Tuple(Of XRControl, List(Of PageItem), Single))
             For Each c In b.Controls.ToList()
@@ -407,8 +419,16 @@ Namespace DevExpress.XtraReports.UI
                 Next
                 If p.Item3 > 0 OrElse shift > 0 Then height = Math.Max(height, c.Y + c.HeightF + shift + p.Item3)
             Next
+            cancelled = saved
             Return height
         End Function
+
+        Private Sub RaiseBeforePrint(c As XRControl)
+            If Not c.OnBeforePrint() Then cancelled.Add(c)
+            For Each child In c.Controls.ToList()
+                RaiseBeforePrint(child)
+            Next
+        End Sub
 
 #End Region
 
@@ -617,7 +637,7 @@ Namespace DevExpress.XtraReports.UI
 
         ''' <summary>Renders a control at an offset (report units) into items; returns how much it grew, or -1 when it does not print.</summary>
         Private Function RenderControl(c As XRControl, ox As Single, oy As Single, items As List(Of PageItem)) As Single
-            If Not c.OnBeforePrint() OrElse Not c.Visible Then Return -1
+            If cancelled.Contains(c) OrElse Not c.Visible Then Return -1
             Dim r As New RectangleF(ox + c.X, oy + c.Y, c.WidthF, c.HeightF)
             Dim grow As Single = 0
             Select Case True
@@ -664,13 +684,12 @@ Namespace DevExpress.XtraReports.UI
                     Dim rowY = r.Y
                     For Each row In rows
                         Dim rh = CSng(r.Height * row.Weight / rowWeights)
-                        row.OnBeforePrint()
                         Dim cells = row.Controls.OfType(Of XRTableCell).ToList()
                         Dim cellWeights = Math.Max(0.0001, cells.Sum(Function(x) x.Weight))
                         Dim cellX = r.X
                         For Each cell In cells
                             Dim cw = CSng(r.Width * cell.Weight / cellWeights)
-                            If cell.OnBeforePrint() AndAlso cell.Visible Then
+                            If Not cancelled.Contains(cell) AndAlso cell.Visible Then
                                 items.Add(TextItem(cell, cell.Text, New RectangleF(cellX, rowY, cw, rh)))
                                 For Each child In cell.Controls
                                     RenderControl(child, cellX, rowY, items)
