@@ -421,14 +421,14 @@ Namespace DevExpress.XtraPrinting
                                       .Text = b.Text, .Font = b.Font, .ForeColor = b.ForeColor, .Borders = b.Sides, .Alignment = a}
         End Function
 
-        ''' <summary>Left, centre and right texts of a page area; [Page #], [Pages #], [Date Printed], [Time Printed], [User Name] are filled in.</summary>
+        ''' <summary>Left, centre and right texts of a page area; [Page # of Pages #], [Page #], [Pages #], [Date Printed], [Time Printed], [User Name] are filled in.</summary>
         Private Sub AddArea(p As Page, area As PageArea, x As Single, y As Single, w As Single, size As SizeF)
             Dim aligns = {TextAlignment.TopLeft, TextAlignment.TopCenter, TextAlignment.TopRight}
             For i = 0 To Math.Min(2, area.Content.Count - 1)
                 Dim text = area.Content(i)
                 If String.IsNullOrEmpty(text) Then Continue For
                 p.Items.Add(New PageItem With {.Kind = ItemKind.Text, .Bounds = New RectangleF(x, y, w, 14), .Font = New Font("Tahoma", 8.25!), .Alignment = aligns(i), .WordWrap = False,
-                    .PageInfoFormat = Function(n, total) text.Replace("[Page #]", CStr(n)).Replace("[Pages #]", CStr(total)).Replace("[Date Printed]", Date.Now.ToShortDateString()).Replace("[Time Printed]", Date.Now.ToShortTimeString()).Replace("[User Name]", Environment.UserName)})
+                    .PageInfoFormat = Function(n, total) text.Replace("[Page # of Pages #]", n & " / " & total).Replace("[Page #]", CStr(n)).Replace("[Pages #]", CStr(total)).Replace("[Date Printed]", Date.Now.ToShortDateString()).Replace("[Time Printed]", Date.Now.ToShortTimeString()).Replace("[User Name]", Environment.UserName)})
             Next
         End Sub
     End Module

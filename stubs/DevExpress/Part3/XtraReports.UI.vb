@@ -529,6 +529,15 @@ Namespace DevExpress.XtraReports.UI
         Public Property Sizing As ImageSizeMode
         Public Property Image As Image
         Public Property ImageSource As DevExpress.XtraPrinting.Drawing.ImageSource
+            Get
+                Return _source
+            End Get
+            Set(value As DevExpress.XtraPrinting.Drawing.ImageSource)
+                _source = value
+                If value IsNot Nothing Then Image = value.Image
+            End Set
+        End Property
+        Private _source As DevExpress.XtraPrinting.Drawing.ImageSource
     End Class
 
     Public Class XRPivotGrid
