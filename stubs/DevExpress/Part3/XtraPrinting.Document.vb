@@ -289,6 +289,7 @@ Namespace DevExpress.XtraPrinting
         Public Widths As New List(Of Single)
         Public Rows As New List(Of List(Of String))
         Public Plain As Boolean
+        Public Picture As Image
 
         ''' <summary>The visible columns and rows of a grid's main view (its members, late bound), or else the table of its data source.</summary>
         Public Shared Function FromComponent(component As Object) As ComponentTable
@@ -322,7 +323,12 @@ Namespace DevExpress.XtraPrinting
             End Try
             Dim table = DataAccess.ToTable(src, "")
             If table Is Nothing Then
-                If TypeOf component Is Control Then t.Headers.Add(CType(component, Control).Text) : t.Widths.Add(100)
+                ' a control without rows (a scheduler, a chart) prints as it looks on screen
+                Dim c = TryCast(component, Control)
+                If c IsNot Nothing AndAlso c.Width > 0 AndAlso c.Height > 0 Then
+                    t.Picture = New Bitmap(c.Width, c.Height)
+                    c.DrawToBitmap(CType(t.Picture, Bitmap), New Rectangle(0, 0, c.Width, c.Height))
+                End If
                 Return t
             End If
             For Each c As DataColumn In table.Columns
@@ -398,7 +404,12 @@ Namespace DevExpress.XtraPrinting
                 areaH = Math.Max(areaH, b.Rect.Bottom)
             Next
             y += areaH
-            If Not t.Plain Then addRow(t.Headers, bold, Color.LightGray)
+            If t.Picture IsNot Nothing Then
+                Dim h = Math.Min(bottom - y, clientW * t.Picture.Height / t.Picture.Width)
+                page.Items.Add(New PageItem With {.Kind = ItemKind.Image, .Image = t.Picture, .Sizing = ImageSizeMode.ZoomImage, .Bounds = New RectangleF(m.Left * k, y * k, clientW * k, h * k)})
+                y += h
+            End If
+            If Not t.Plain AndAlso t.Headers.Count > 0 Then addRow(t.Headers, bold, Color.LightGray)
             For Each r In t.Rows
                 addRow(r, font, Color.Transparent)
             Next

@@ -419,6 +419,23 @@ Namespace DevExpress.XtraReports.UI
                 Next
                 If p.Item3 > 0 OrElse shift > 0 Then height = Math.Max(height, c.Y + c.HeightF + shift + p.Item3)
             Next
+            ' controls anchored to the bottom follow a band that grew: anchored top and bottom they stretch, else they move down
+            Dim grown = (height - b.HeightF) * k
+            If grown > 0 Then
+                For Each p In placed.Where(Function(t) (t.Item1.AnchorVertical And VerticalAnchorStyles.Bottom) <> 0)
+                    Dim stretch = (p.Item1.AnchorVertical And VerticalAnchorStyles.Top) <> 0
+                    For Each it In p.Item2
+                        If it.Kind = ItemKind.Line Then
+                            it.LineTo = New PointF(it.LineTo.X, it.LineTo.Y + grown)
+                            If Not stretch OrElse it.LineFrom.X <> it.LineTo.X Then it.LineFrom = New PointF(it.LineFrom.X, it.LineFrom.Y + grown)
+                        ElseIf stretch Then
+                            it.Bounds.Height += grown
+                        Else
+                            it.Bounds.Offset(0, grown)
+                        End If
+                    Next
+                Next
+            End If
             cancelled = saved
             Return height
         End Function

@@ -15,6 +15,7 @@ Namespace DevExpress.XtraReports.UI
         Public Event BeforePrint As PrintEventHandler
         Public Event AfterPrint As EventHandler
 
+        Private Shared ReadOnly DefaultReportFont As New Font("Times New Roman", 9.75!)
         Friend Parent As XRControl
         Friend X, Y, W, H As Single
         Private _font As Font
@@ -93,7 +94,7 @@ Namespace DevExpress.XtraReports.UI
             Get
                 If _font IsNot Nothing Then Return _font
                 If Parent IsNot Nothing Then Return Parent.Font
-                Return New Font("Times New Roman", 9.75!)
+                Return DefaultReportFont
             End Get
             Set(value As Font)
                 _font = value
