@@ -234,18 +234,23 @@ Namespace DevExpress.XtraReports.UI
                 PrintBand(detail)
                 For Each d In details
                     If d.Visible Then
-                        If d.OnBeforePrint() AndAlso d.Visible Then PrintLevel(d, DetailRows(d, lvl))
+                        If d.OnBeforePrint() AndAlso d.Visible Then
+                            Dim childRows = DetailRows(d, lvl)
+                            If childRows.Count > 0 Then PrintLevel(d, childRows)
+                        End If
                     End If
                 Next
             Next
             lvl.Index = n - 1
-            For gi = groups.Count - 1 To 0 Step -1
-                PrintBand(FooterOf(footers, groups(gi)), True)
-                repeating.Remove(groups(gi))
-            Next
-            For Each f In footers.Where(Function(x) Not groups.Any(Function(g) g.Level = x.Level))
-                PrintBand(f, True)
-            Next
+            If n > 0 Then
+                For gi = groups.Count - 1 To 0 Step -1
+                    PrintBand(FooterOf(footers, groups(gi)), True)
+                    repeating.Remove(groups(gi))
+                Next
+                For Each f In footers.Where(Function(x) Not groups.Any(Function(g) g.Level = x.Level))
+                    PrintBand(f, True)
+                Next
+            End If
             Dim rf = owner.Bands.OfType(Of ReportFooterBand).FirstOrDefault()
             PrintBand(rf, atBottom:=rf IsNot Nothing AndAlso rf.PrintAtBottom)
             levels.Remove(lvl)
