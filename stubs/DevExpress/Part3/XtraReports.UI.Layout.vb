@@ -39,6 +39,7 @@ Namespace DevExpress.XtraReports.UI
         Private ReadOnly repeating As New List(Of GroupHeaderBand)
         Private ReadOnly runKeys As New Dictionary(Of Band, Integer)
         Private ReadOnly entries As New Dictionary(Of Band, Integer)
+        Private cancelled As New HashSet(Of XRControl)
         ' multi-column detail: current column, top and height of the current line of columns
         Private colIndex As Integer, colTop, colHeight As Single
 
@@ -230,23 +231,26 @@ Namespace DevExpress.XtraReports.UI
                         If g.RepeatEveryPage Then repeating.Add(g)
                     Next
                 End If
-                If lvl.PageFirst < 0 Then lvl.PageFirst = i
-                lvl.PageLast = i
                 PrintBand(detail)
                 For Each d In details
                     If d.Visible Then
-                        If d.OnBeforePrint() AndAlso d.Visible Then PrintLevel(d, DetailRows(d, lvl))
+                        If d.OnBeforePrint() AndAlso d.Visible Then
+                            Dim childRows = DetailRows(d, lvl)
+                            If childRows.Count > 0 Then PrintLevel(d, childRows)
+                        End If
                     End If
                 Next
             Next
             lvl.Index = n - 1
-            For gi = groups.Count - 1 To 0 Step -1
-                PrintBand(FooterOf(footers, groups(gi)), True)
-                repeating.Remove(groups(gi))
-            Next
-            For Each f In footers.Where(Function(x) Not groups.Any(Function(g) g.Level = x.Level))
-                PrintBand(f, True)
-            Next
+            If n > 0 Then
+                For gi = groups.Count - 1 To 0 Step -1
+                    PrintBand(FooterOf(footers, groups(gi)), True)
+                    repeating.Remove(groups(gi))
+                Next
+                For Each f In footers.Where(Function(x) Not groups.Any(Function(g) g.Level = x.Level))
+                    PrintBand(f, True)
+                Next
+            End If
             Dim rf = owner.Bands.OfType(Of ReportFooterBand).FirstOrDefault()
             PrintBand(rf, atBottom:=rf IsNot Nothing AndAlso rf.PrintAtBottom)
             levels.Remove(lvl)
@@ -347,6 +351,13 @@ Namespace DevExpress.XtraReports.UI
                 Place(items, 0, y)
                 y += h
             End If
+            If TypeOf b Is DetailBand Then
+                Dim lvl = levels.LastOrDefault(Function(l) l.Owner Is b.Parent)
+                If lvl IsNot Nothing Then
+                    If lvl.PageFirst < 0 Then lvl.PageFirst = lvl.Index
+                    lvl.PageLast = lvl.Index
+                End If
+            End If
             b.OnAfterPrint()
             If breakPending OrElse b.PageBreak = PageBreak.AfterBand OrElse (b.PageBreak = PageBreak.AfterBandExceptLastEntry AndAlso Not lastEntry) Then
                 breakPending = False
@@ -381,6 +392,12 @@ Namespace DevExpress.XtraReports.UI
             For Each c In b.Controls
                 Evaluate(c, b)
             Next
+            ' every control's BeforePrint runs before any is drawn, so a handler may change another control's text
+            Dim saved = cancelled
+            cancelled = New HashSet(Of XRControl)
+            For Each c In b.Controls.ToList()
+                RaiseBeforePrint(c)
+            Next
             If b.BackColor.A > 0 Then items.Add(New PageItem With {.Kind = ItemKind.Box, .Bounds = New RectangleF(0, 0, (pageW - mL - mR) * k, b.HeightF * k), .BackColor = b.BackColor, .RowKey = rowKey})
             Dim placed As New List(Of Tuple(Of XRControl, List(Of PageItem), Single))
             For Each c In b.Controls.ToList()
@@ -407,8 +424,33 @@ Namespace DevExpress.XtraReports.UI
                 Next
                 If p.Item3 > 0 OrElse shift > 0 Then height = Math.Max(height, c.Y + c.HeightF + shift + p.Item3)
             Next
+            ' controls anchored to the bottom follow a band that grew: anchored top and bottom they stretch, else they move down
+            Dim grown = (height - b.HeightF) * k
+            If grown > 0 Then
+                For Each p In placed.Where(Function(t) (t.Item1.AnchorVertical And VerticalAnchorStyles.Bottom) <> 0)
+                    Dim stretch = (p.Item1.AnchorVertical And VerticalAnchorStyles.Top) <> 0
+                    For Each it In p.Item2
+                        If it.Kind = ItemKind.Line Then
+                            it.LineTo = New PointF(it.LineTo.X, it.LineTo.Y + grown)
+                            If Not stretch OrElse it.LineFrom.X <> it.LineTo.X Then it.LineFrom = New PointF(it.LineFrom.X, it.LineFrom.Y + grown)
+                        ElseIf stretch Then
+                            it.Bounds.Height += grown
+                        Else
+                            it.Bounds.Offset(0, grown)
+                        End If
+                    Next
+                Next
+            End If
+            cancelled = saved
             Return height
         End Function
+
+        Private Sub RaiseBeforePrint(c As XRControl)
+            If Not c.OnBeforePrint() Then cancelled.Add(c)
+            For Each child In c.Controls.ToList()
+                RaiseBeforePrint(child)
+            Next
+        End Sub
 
 #End Region
 
@@ -617,7 +659,7 @@ Namespace DevExpress.XtraReports.UI
 
         ''' <summary>Renders a control at an offset (report units) into items; returns how much it grew, or -1 when it does not print.</summary>
         Private Function RenderControl(c As XRControl, ox As Single, oy As Single, items As List(Of PageItem)) As Single
-            If Not c.OnBeforePrint() OrElse Not c.Visible Then Return -1
+            If cancelled.Contains(c) OrElse Not c.Visible Then Return -1
             Dim r As New RectangleF(ox + c.X, oy + c.Y, c.WidthF, c.HeightF)
             Dim grow As Single = 0
             Select Case True
@@ -664,13 +706,12 @@ Namespace DevExpress.XtraReports.UI
                     Dim rowY = r.Y
                     For Each row In rows
                         Dim rh = CSng(r.Height * row.Weight / rowWeights)
-                        row.OnBeforePrint()
                         Dim cells = row.Controls.OfType(Of XRTableCell).ToList()
                         Dim cellWeights = Math.Max(0.0001, cells.Sum(Function(x) x.Weight))
                         Dim cellX = r.X
                         For Each cell In cells
                             Dim cw = CSng(r.Width * cell.Weight / cellWeights)
-                            If cell.OnBeforePrint() AndAlso cell.Visible Then
+                            If Not cancelled.Contains(cell) AndAlso cell.Visible Then
                                 items.Add(TextItem(cell, cell.Text, New RectangleF(cellX, rowY, cw, rh)))
                                 For Each child In cell.Controls
                                     RenderControl(child, cellX, rowY, items)
