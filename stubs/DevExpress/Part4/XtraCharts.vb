@@ -1,11 +1,8 @@
 ' Stand-in for the DevExpress namespace DevExpress.XtraCharts: only the types and members that LineWin uses, on Windows Forms.
+' ChartControl draws its series template from its data source with System.Windows.Forms.DataVisualization.
+Imports Charting = System.Windows.Forms.DataVisualization.Charting
+
 Namespace DevExpress.XtraCharts
-
-    Public Class ChartControl
-    End Class
-
-    Public Class ChartTitle
-    End Class
 
     Public Enum LegendAlignmentHorizontal
         [Center]
@@ -23,15 +20,6 @@ Namespace DevExpress.XtraCharts
         [Currency]
         [Percent]
     End Enum
-
-    Public Class Pie3DSeriesLabel
-    End Class
-
-    Public Class Pie3DSeriesView
-    End Class
-
-    Public Class PiePointOptions
-    End Class
 
     Public Enum PieSeriesLabelPosition
         [TwoColumns]
@@ -55,7 +43,218 @@ Namespace DevExpress.XtraCharts
     Public Class SeriesTitle
     End Class
 
+    Public Class ChartTitle
+        Public Property Text As String
+    End Class
+
     Public Class SimpleDiagram3D
+        Implements ISupportInitialize
+
+        Public Property Dimension As Integer
+        Public Property RotationMatrixSerializable As String
+        Public Property RuntimeRotation As Boolean
+        Public Property RuntimeScrolling As Boolean
+        Public Property RuntimeZooming As Boolean
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+    Public Class PiePointOptions
+        Public Property PointView As PointView
+        Public ReadOnly Property ValueNumericOptions As New NumericOptions
+        Public ReadOnly Property PercentOptions As New PercentOptionsSet
+
+        Public Class NumericOptions
+            Public Property Format As NumericFormat
+        End Class
+
+        Public Class PercentOptionsSet
+            Public Property ValueAsPercent As Boolean = True
+        End Class
+    End Class
+
+    Public Class Pie3DSeriesLabel
+        Implements ISupportInitialize
+
+        Public Property LineVisible As Boolean
+        Public Property PointOptions As PiePointOptions
+        Public Property Position As PieSeriesLabelPosition
+        Public Property ResolveOverlappingMode As ResolveOverlappingMode
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+    Public Class Pie3DSeriesView
+        Implements ISupportInitialize
+
+        Public Property SizeAsPercentage As Double = 100
+        Public ReadOnly Property Titles As New List(Of SeriesTitle)
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+    Public Class ChartControl
+        Inherits UserControl
+        Implements ISupportInitialize
+
+        Private ReadOnly chart As New Charting.Chart() With {.Dock = DockStyle.Fill}
+        Private shownData As String
+
+        Public Sub New()
+            Controls.Add(chart)
+        End Sub
+
+        Public Property DataSource As Object
+        Public Property Diagram As SimpleDiagram3D
+        Public Property SeriesDataMember As String
+        Public Property SeriesSerializable As Series()
+        Public ReadOnly Property SeriesTemplate As New SeriesTemplateSettings
+        Public ReadOnly Property Legend As New LegendSettings
+        Public ReadOnly Property Titles As New List(Of ChartTitle)
+
+        Public Class SeriesTemplateSettings
+            Public Property ArgumentDataMember As String
+            Public Property ArgumentScaleType As ScaleType
+            Public Property Label As Pie3DSeriesLabel
+            Public Property LegendPointOptions As PiePointOptions
+            Public Property SynchronizePointOptions As Boolean
+            Public Property ValueDataMembersSerializable As String
+            Public Property View As Pie3DSeriesView
+        End Class
+
+        Public Class LegendSettings
+            Public Property AlignmentHorizontal As LegendAlignmentHorizontal
+            Public Property AlignmentVertical As LegendAlignmentVertical
+            Public Property Antialiasing As Boolean
+            Public Property Direction As LegendDirection
+            Public Property EquallySpacedItems As Boolean
+            Public Property MaxHorizontalPercentage As Double
+            Public Property MaxVerticalPercentage As Double
+            Public ReadOnly Property Border As New VisibleSetting
+            Public ReadOnly Property Shadow As New VisibleSetting
+        End Class
+
+        Public Class VisibleSetting
+            Public Property Visible As Boolean = True
+        End Class
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+
+        ''' <summary>While the control exists, its data is read again whenever the application goes idle; the chart is rebuilt only when the data changed.</summary>
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            AddHandler Application.Idle, AddressOf RefreshData
+        End Sub
+
+        Protected Overrides Sub OnHandleDestroyed(e As EventArgs)
+            RemoveHandler Application.Idle, AddressOf RefreshData
+            MyBase.OnHandleDestroyed(e)
+        End Sub
+
+        Private Sub RefreshData(sender As Object, e As EventArgs)
+            Dim points As List(Of KeyValuePair(Of String, Double)) = ReadPoints()
+            Dim key As String = String.Join(ChrW(1), points.Select(Function(p) p.Key & ChrW(2) & p.Value.ToString("R")))
+            If key = shownData Then Return
+            shownData = key
+            Build(points)
+        End Sub
+
+        Private Sub Build(points As List(Of KeyValuePair(Of String, Double)))
+            chart.Series.Clear()
+            chart.ChartAreas.Clear()
+            chart.Legends.Clear()
+            chart.Titles.Clear()
+            Dim area As New Charting.ChartArea("Area")
+            area.Area3DStyle.Enable3D = Diagram IsNot Nothing
+            chart.ChartAreas.Add(area)
+            For Each t In Titles
+                chart.Titles.Add(t.Text)
+            Next
+            Dim legend As New Charting.Legend("Legend") With {.Docking = Charting.Docking.Bottom, .Alignment = StringAlignment.Center}
+            chart.Legends.Add(legend)
+            Dim s As New Charting.Series("Series") With {.ChartType = Charting.SeriesChartType.Pie, .ChartArea = "Area", .Legend = "Legend"}
+            Dim labelFormat As String = FormatOf(If(SeriesTemplate.Label Is Nothing, Nothing, SeriesTemplate.Label.PointOptions))
+            Dim legendFormat As String = FormatOf(SeriesTemplate.LegendPointOptions)
+            Dim total As Double = points.Sum(Function(p) Math.Abs(p.Value))
+            For Each p In points
+                Dim i As Integer = s.Points.AddXY(p.Key, p.Value)
+                s.Points(i).Label = Shown(p.Value, total, labelFormat)
+                s.Points(i).LegendText = p.Key & ": " & Shown(p.Value, total, legendFormat)
+            Next
+            If SeriesTemplate.Label IsNot Nothing AndAlso SeriesTemplate.Label.Position = PieSeriesLabelPosition.TwoColumns Then s("PieLabelStyle") = "Outside"
+            chart.Series.Add(s)
+        End Sub
+
+        Private Shared Function FormatOf(options As PiePointOptions) As String
+            If options Is Nothing Then Return "N2"
+            If options.ValueNumericOptions.Format = NumericFormat.Percent Then Return "P"
+            Return "C"
+        End Function
+
+        Private Shared Function Shown(value As Double, total As Double, format As String) As String
+            If format = "P" Then Return If(total = 0, 0.0, Math.Abs(value) / total).ToString("P1")
+            Return value.ToString(format)
+        End Function
+
+        ''' <summary>
+        ''' Argument and value per point: from the template's data members when the source has them,
+        ''' else (a pivot grid) its row-area field against the sum of its data-area field.
+        ''' </summary>
+        Private Function ReadPoints() As List(Of KeyValuePair(Of String, Double))
+            Dim result As New List(Of KeyValuePair(Of String, Double))
+            Dim table As DataTable = TableOf(DataSource)
+            Dim argument As String = SeriesTemplate.ArgumentDataMember
+            Dim value As String = SeriesTemplate.ValueDataMembersSerializable
+            If table Is Nothing OrElse Not (table.Columns.Contains(argument) AndAlso table.Columns.Contains(value)) Then
+                If DataSource Is Nothing OrElse TypeOf DataSource Is DataTable OrElse TypeOf DataSource Is DataView Then Return result
+                ' A pivot grid (another part's type): its data table and field areas, late bound.
+                Dim pivot As Object = DataSource
+                table = TableOf(pivot.DataSource)
+                If table Is Nothing Then Return result
+                argument = Nothing : value = Nothing
+                For Each f As Object In CType(pivot.Fields, IEnumerable)
+                    Dim areaName As String = f.Area.ToString()
+                    If areaName = "RowArea" AndAlso argument Is Nothing Then argument = CStr(f.FieldName)
+                    If areaName = "DataArea" AndAlso value Is Nothing Then value = CStr(f.FieldName)
+                Next
+                If argument Is Nothing OrElse value Is Nothing OrElse Not table.Columns.Contains(argument) OrElse Not table.Columns.Contains(value) Then Return result
+            End If
+            Dim sums As New Dictionary(Of String, Double)
+            For Each row As DataRow In table.Rows
+                If row.RowState = DataRowState.Deleted Then Continue For
+                Dim k As String = Convert.ToString(row(argument))
+                Dim v As Double = If(TypeOf row(value) Is DBNull, 0.0, Convert.ToDouble(row(value)))
+                Dim sum As Double = 0
+                sums.TryGetValue(k, sum)
+                sums(k) = sum + v
+            Next
+            result.AddRange(sums)
+            Return result
+        End Function
+
+        Private Shared Function TableOf(source As Object) As DataTable
+            If TypeOf source Is DataTable Then Return DirectCast(source, DataTable)
+            If TypeOf source Is DataView Then Return DirectCast(source, DataView).ToTable()
+            If TypeOf source Is DataSet AndAlso DirectCast(source, DataSet).Tables.Count > 0 Then Return DirectCast(source, DataSet).Tables(0)
+            Return Nothing
+        End Function
+
     End Class
 
 End Namespace
