@@ -1,7 +1,8 @@
 ' Stand-in for the DevExpress namespace DevExpress.XtraGauges.Base: only the types and members that LineWin uses, on Windows Forms.
 Namespace DevExpress.XtraGauges.Base
 
-    Public Class IGauge
-    End Class
+    ''' <summary>A gauge that a GaugeControl shows.</summary>
+    Public Interface IGauge
+    End Interface
 
 End Namespace
