@@ -38,6 +38,7 @@ Namespace DevExpress.Spreadsheet
 
         Public Overrides Function ToString() As String
             If Raw Is Nothing Then Return ""
+            If TypeOf Raw Is Date AndAlso CDate(Raw).TimeOfDay = TimeSpan.Zero Then Return CDate(Raw).ToShortDateString()
             Return Convert.ToString(Raw, CultureInfo.CurrentCulture)
         End Function
     End Class

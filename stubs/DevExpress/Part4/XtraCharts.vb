@@ -1,6 +1,6 @@
 ' Stand-in for the DevExpress namespace DevExpress.XtraCharts: only the types and members that LineWin uses, on Windows Forms.
-' ChartControl draws its series template from its data source with System.Windows.Forms.DataVisualization.
-Imports Charting = System.Windows.Forms.DataVisualization.Charting
+' ChartControl draws its series template (a pie) from its data source with GDI+: Mono's
+' System.Windows.Forms.DataVisualization only raises paint events and draws no series.
 
 Namespace DevExpress.XtraCharts
 
@@ -109,11 +109,13 @@ Namespace DevExpress.XtraCharts
         Inherits UserControl
         Implements ISupportInitialize
 
-        Private ReadOnly chart As New Charting.Chart() With {.Dock = DockStyle.Fill}
+        Private points As New List(Of KeyValuePair(Of String, Double))
         Private shownData As String
 
         Public Sub New()
-            Controls.Add(chart)
+            DoubleBuffered = True
+            ResizeRedraw = True
+            BackColor = Color.White
         End Sub
 
         Public Property DataSource As Object
@@ -160,6 +162,7 @@ Namespace DevExpress.XtraCharts
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
             MyBase.OnHandleCreated(e)
             AddHandler Application.Idle, AddressOf RefreshData
+            RefreshData(Me, EventArgs.Empty)
         End Sub
 
         Protected Overrides Sub OnHandleDestroyed(e As EventArgs)
@@ -168,37 +171,75 @@ Namespace DevExpress.XtraCharts
         End Sub
 
         Private Sub RefreshData(sender As Object, e As EventArgs)
-            Dim points As List(Of KeyValuePair(Of String, Double)) = ReadPoints()
-            Dim key As String = String.Join(ChrW(1), points.Select(Function(p) p.Key & ChrW(2) & p.Value.ToString("R")))
+            Dim read As List(Of KeyValuePair(Of String, Double)) = ReadPoints()
+            Dim key As String = String.Join(ChrW(1), read.Select(Function(p) p.Key & ChrW(2) & p.Value.ToString("R")))
             If key = shownData Then Return
             shownData = key
-            Build(points)
+            points = read
+            Invalidate()
         End Sub
 
-        Private Sub Build(points As List(Of KeyValuePair(Of String, Double)))
-            chart.Series.Clear()
-            chart.ChartAreas.Clear()
-            chart.Legends.Clear()
-            chart.Titles.Clear()
-            Dim area As New Charting.ChartArea("Area")
-            area.Area3DStyle.Enable3D = Diagram IsNot Nothing
-            chart.ChartAreas.Add(area)
+        Private Shared ReadOnly Palette As Color() = {Color.FromArgb(91, 155, 213), Color.FromArgb(237, 125, 49), Color.FromArgb(165, 165, 165), Color.FromArgb(255, 192, 0),
+                                                      Color.FromArgb(68, 114, 196), Color.FromArgb(112, 173, 71), Color.FromArgb(38, 68, 120), Color.FromArgb(158, 72, 14)}
+
+        ''' <summary>Titles on top, the pie with value labels, the legend below.</summary>
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            Dim g As Graphics = e.Graphics
+            g.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
+            Dim top As Integer = 4
             For Each t In Titles
-                chart.Titles.Add(t.Text)
+                Using f As New Font(Font.FontFamily, Font.Size * 1.4F, FontStyle.Bold)
+                    TextRenderer.DrawText(g, t.Text, f, New Rectangle(0, top, Width, f.Height + 4), ForeColor, TextFormatFlags.HorizontalCenter)
+                    top += f.Height + 6
+                End Using
             Next
-            Dim legend As New Charting.Legend("Legend") With {.Docking = Charting.Docking.Bottom, .Alignment = StringAlignment.Center}
-            chart.Legends.Add(legend)
-            Dim s As New Charting.Series("Series") With {.ChartType = Charting.SeriesChartType.Pie, .ChartArea = "Area", .Legend = "Legend"}
             Dim labelFormat As String = FormatOf(If(SeriesTemplate.Label Is Nothing, Nothing, SeriesTemplate.Label.PointOptions))
             Dim legendFormat As String = FormatOf(SeriesTemplate.LegendPointOptions)
             Dim total As Double = points.Sum(Function(p) Math.Abs(p.Value))
-            For Each p In points
-                Dim i As Integer = s.Points.AddXY(p.Key, p.Value)
-                s.Points(i).Label = Shown(p.Value, total, labelFormat)
-                s.Points(i).LegendText = p.Key & ": " & Shown(p.Value, total, legendFormat)
+            Dim legendHeight As Integer = Math.Min(points.Count * (Font.Height + 2), CInt(Height * If(Legend.MaxVerticalPercentage > 0, Legend.MaxVerticalPercentage, 30) / 100))
+            Dim depth As Integer = If(Diagram Is Nothing, 0, 12)
+            Dim room As New Rectangle(0, top, Width, Height - top - legendHeight - 8)
+            Dim size As Integer = CInt(Math.Min(room.Width * 0.6, room.Height - depth - 2 * Font.Height) * (If(SeriesTemplate.View Is Nothing, 100, SeriesTemplate.View.SizeAsPercentage) / 100))
+            If size > 10 AndAlso total > 0 Then
+                Dim pie As New Rectangle(room.X + (room.Width - size) \ 2, room.Y + (room.Height - size - depth) \ 2, size, size)
+                For d As Integer = depth To 1 Step -1
+                    DrawSlices(g, New Rectangle(pie.X, pie.Y + d, pie.Width, pie.Height), total, 0.7)
+                Next
+                DrawSlices(g, pie, total, 1.0)
+                Dim angle As Double = -90
+                For Each p In points
+                    Dim sweep As Double = Math.Abs(p.Value) / total * 360
+                    Dim mid As Double = (angle + sweep / 2) * Math.PI / 180
+                    Dim cx As Double = pie.X + pie.Width / 2.0 + Math.Cos(mid) * (pie.Width / 2.0 + 14)
+                    Dim cy As Double = pie.Y + pie.Height / 2.0 + Math.Sin(mid) * (pie.Height / 2.0 + 14)
+                    Dim text As String = Shown(p.Value, total, labelFormat)
+                    Dim sz As Size = TextRenderer.MeasureText(text, Font)
+                    TextRenderer.DrawText(g, text, Font, New Point(CInt(cx - If(Math.Cos(mid) < 0, sz.Width, 0)), CInt(cy - sz.Height / 2)), ForeColor)
+                    angle += sweep
+                Next
+            End If
+            Dim y As Integer = Height - legendHeight - 4
+            For i As Integer = 0 To points.Count - 1
+                If y + Font.Height > Height Then Exit For
+                Using b As New SolidBrush(Palette(i Mod Palette.Length))
+                    g.FillRectangle(b, 6, y + 2, 10, 10)
+                End Using
+                TextRenderer.DrawText(g, points(i).Key & ": " & Shown(points(i).Value, total, legendFormat), Font, New Point(20, y), ForeColor)
+                y += Font.Height + 2
             Next
-            If SeriesTemplate.Label IsNot Nothing AndAlso SeriesTemplate.Label.Position = PieSeriesLabelPosition.TwoColumns Then s("PieLabelStyle") = "Outside"
-            chart.Series.Add(s)
+        End Sub
+
+        Private Sub DrawSlices(g As Graphics, pie As Rectangle, total As Double, shade As Double)
+            Dim angle As Single = -90
+            For i As Integer = 0 To points.Count - 1
+                Dim sweep As Single = CSng(Math.Abs(points(i).Value) / total * 360)
+                Dim c As Color = Palette(i Mod Palette.Length)
+                Using b As New SolidBrush(Color.FromArgb(CInt(c.R * shade), CInt(c.G * shade), CInt(c.B * shade)))
+                    If sweep > 0 Then g.FillPie(b, pie, angle, sweep)
+                End Using
+                angle += sweep
+            Next
         End Sub
 
         Private Shared Function FormatOf(options As PiePointOptions) As String

@@ -55,18 +55,25 @@ Namespace DevExpress.XtraGauges.Win.Gauges.Digital
         Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
 
-        ''' <summary>Unlit "8" cells behind the lit text, right-aligned in DigitCount places.</summary>
+        ''' <summary>Unlit "8" cells behind the lit text, right-aligned in DigitCount digit places.</summary>
         Friend Sub Paint(g As Graphics)
             Dim area As Rectangle = Bounds
             If Padding IsNot Nothing Then area = New Rectangle(area.X + Padding.Left, area.Y + Padding.Top, area.Width - Padding.Left - Padding.Right, area.Height - Padding.Top - Padding.Bottom)
             If area.Width <= 0 OrElse area.Height <= 0 Then Return
-            Dim places As Integer = Math.Max(DigitCount, If(myText, "").Replace(".", "").Replace(",", "").Length)
-            Dim offText As String = New String("8"c, places)
-            Dim onText As String = If(myText, "").PadLeft(places)
-            Using f As New Font(FontFamily.GenericMonospace, Math.Max(area.Height * 0.6F, 6.0F), FontStyle.Bold, GraphicsUnit.Pixel)
-                Dim flags As TextFormatFlags = TextFormatFlags.Right Or TextFormatFlags.VerticalCenter Or TextFormatFlags.NoPadding
-                If AppearanceOff.ContentBrush IsNot Nothing Then TextRenderer.DrawText(g, offText, f, area, AppearanceOff.ContentBrush.Color, flags)
-                TextRenderer.DrawText(g, onText, f, area, If(AppearanceOn.ContentBrush Is Nothing, Color.Black, AppearanceOn.ContentBrush.Color), flags)
+            Dim onText As String = If(myText, "")
+            Dim digits As Integer = onText.Count(Function(ch) ch <> "."c AndAlso ch <> ","c)
+            If digits < DigitCount Then onText = New String(" "c, DigitCount - digits) & onText
+            Dim offText As New String(onText.Select(Function(ch) If(ch = "."c OrElse ch = ","c, ch, "8"c)).ToArray())
+            Dim cellWidth As Single = CSng(area.Width) / Math.Max(onText.Length, 1)
+            Using f As New Font(FontFamily.GenericMonospace, Math.Max(Math.Min(area.Height * 0.7F, cellWidth * 1.4F), 6.0F), FontStyle.Bold, GraphicsUnit.Pixel),
+                  offBrush As New SolidBrush(If(AppearanceOff.ContentBrush Is Nothing, Color.Transparent, AppearanceOff.ContentBrush.Color)),
+                  onBrush As New SolidBrush(If(AppearanceOn.ContentBrush Is Nothing, Color.Black, AppearanceOn.ContentBrush.Color)),
+                  format As New StringFormat() With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Center}
+                For i As Integer = 0 To onText.Length - 1
+                    Dim cell As New RectangleF(area.X + i * cellWidth, area.Y, cellWidth, area.Height)
+                    g.DrawString(offText(i), f, offBrush, cell, format)
+                    g.DrawString(onText(i), f, onBrush, cell, format)
+                Next
             End Using
         End Sub
     End Class
