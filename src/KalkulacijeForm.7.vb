@@ -64,7 +64,7 @@ Partial Public Class KalkulacijeForm
 
 #Region "Servisi"
     Private Sub btnSpajanjeKalkulacija_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnSpajanjeKalkulacija.ItemClick
-        Servisi(ServisiEnum.SpajanjeKalkulacija)
+        Servisi(modConstants.Servisi.SpajanjeKalkulacija)
     End Sub
 
     Private Sub btnSpojiDvijeKalkulacije_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnSpojiDvijeKalkulacije.ItemClick
@@ -74,11 +74,11 @@ Partial Public Class KalkulacijeForm
     ''' GenerisanjeNazvanja
     ''' </summary>
     Private Sub btnGenerisanjeNaimenovanja_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnGenerisanjeNaimenovanja.ItemClick
-        Servisi(ServisiEnum.GenerisanjeNaimenovanja)
+        Servisi(modConstants.Servisi.GenerisanjeNaimenovanja)
     End Sub
 
     Private Sub btnGenerisanjeSkarta_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnGenerisanjeSkarta.ItemClick
-        Servisi(ServisiEnum.GenerisanjeSkarta)
+        Servisi(modConstants.Servisi.GenerisanjeSkarta)
     End Sub
 #End Region
 

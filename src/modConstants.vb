@@ -829,15 +829,30 @@ Module modConstants
         Pravo_datum_dokumenta_PP_PR_otpremnica_RN = 7
     End Enum
 
+    ''' <summary>
+    ''' Servisi kalkulacija: vrijednosti su slucajevi KalkulacijeForm.Servisi (lokacije i rokovi tamo
+    ''' nemaju slucaj).
+    ''' </summary>
+    Enum Servisi As Short
+        SerialeDok = 2
+        KopiranjeDok = 1
+        Serijski = 6
+        LokacijeDok = 3
+        Lokacije = 4
+        Rokovi = 5
+        RokoviDok = 15
+        SpajanjeKalkulacija = 10
+        GenerisanjeNaimenovanja = 11
+        GenerisanjeSkarta = 13
+    End Enum
+
     Enum OperationRightsEnum As Short
-        None = 0
         Read = 1
         ReadUpdate = 2
         ReadUpdateInsert = 3
     End Enum
 
     Enum VrstePrikazaEnum As Short
-        Standard = 0
         AzuriranjeZaglavlja = 1
     End Enum
 

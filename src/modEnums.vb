@@ -29,15 +29,19 @@ Public Enum DOCFLAGS As Short
     ZIP = 7
 End Enum
 
+''' <summary>
+''' Popratni dokumenti inventure: slucajevi InventuraForm.PrintajPopratneDokumente (0 lista, 4
+''' popunjena lista, 1/2 razlike, 3 labele, 11 zapisnik, 101/102 tabele).
+''' </summary>
 Public Enum RM_Dokumenti_INV
-    InventurListaSaKolicinama = 1
-    InventurListaSaKolicinamaPopunjeno = 2
-    ViskoviIManjkovi = 3
-    ViskoviIManjkoviMinimizirano = 4
-    ViskoviIManjkoviPopunjeno = 5
-    ViskoviIManjkoviBarKod = 6
-    NivelacijaPoInventuri = 7
-    Deklaracije = 8
+    InventurListaSaKolicinama = 0
+    ViskoviIManjkovi = 1
+    ViskoviIManjkoviMinimizirano = 2
+    Deklaracije = 3
+    InventurListaSaKolicinamaPopunjeno = 4
+    NivelacijaPoInventuri = 11
+    ViskoviIManjkoviPopunjeno = 101
+    ViskoviIManjkoviBarKod = 102
 End Enum
 
 Public Enum VrsteSkladistaID
@@ -47,33 +51,27 @@ Public Enum VrsteSkladistaID
 End Enum
 
 ''' <summary>
-''' Nivoi prava na dokumentu, rastuci: pregled, dodavanje, izmjena, ogranicenje knjizenja.
+''' Nivoi prava na dokumentu, rastuci: dodavanje, izmjena, ogranicenje knjizenja.
 ''' </summary>
 Public Enum PravaPristupa As Short
-    BezPrava = 0
-    Pregled = 1
     Dodavanje = 2
     Izmjena = 3
     OgranicenjeKnjizenja = 4
 End Enum
 
 Public Enum OsobaPravo As Short
-    Pravo_NONE = 0
     Pravo_READ_ONLY = 1
 End Enum
 
 Public Enum PristupNivo As Short
-    Pravo_Nema = 0
     Pravo_Readonly = 1
 End Enum
 
 Public Enum ProfitRestrictionLevel As Short
     No = 0
-    Yes = 1
 End Enum
 
 Public Enum PumpeSoftverEnum As Short
-    Nema = 0
     DeltaPetrol = 1
     Caljkusic = 2
 End Enum
@@ -85,17 +83,14 @@ Public Enum enumTipStatistikeGlobal As Short
     Obustave = 4
 End Enum
 
+''' <summary>
+''' Popratni dokumenti reversa: slucajevi ReversiForm.PrintajPopratneDokumente.
+''' </summary>
 Public Enum PopratniDokument
-    Reklamaciono = 1
-    DOA = 2
-    DAP = 3
-    TransportniNalog = 4
-End Enum
-
-Public Enum ServisiEnum
-    SpajanjeKalkulacija = 1
-    GenerisanjeNaimenovanja = 2
-    GenerisanjeSkarta = 3
+    Reklamaciono = 0
+    DOA = 1
+    DAP = 2
+    TransportniNalog = 3
 End Enum
 
 Public Enum StatusDataAccessEnum As Short
@@ -109,7 +104,6 @@ Public Enum Datamodul
 End Enum
 
 Public Enum PozivEnum
-    Standard = 0
     Forma = 1
 End Enum
 
@@ -130,13 +124,14 @@ Public Enum stavkaMeniToPartnerEnum
 End Enum
 
 Public Enum PartneriFormMode
-    Partneri = 1
     Radnici = 2
 End Enum
 
+''' <summary>
+''' Stanje panela GKKUFKIFForm.LockPanel: 0 otkljucava tablicu.
+''' </summary>
 Public Enum EditLock
-    UNLOCK = 0
-    LOCK_NG = 1
+    LOCK_NG = 0
 End Enum
 
 ''' <summary>
@@ -159,6 +154,5 @@ Public Enum DOCPARENT As Short
 End Enum
 
 Public Enum myPRIKAZTypes
-    S00_Standard = 0
     S01_PrikazBezStavki = 1
 End Enum
