@@ -57,7 +57,7 @@ Partial Module modMain
         End Get
     End Property
 
-    Private Function SifrarniciClient() As CloudSifrarnici.CloudSifrarniciClient
+    Friend Function SifrarniciClient() As CloudSifrarnici.CloudSifrarniciClient
         Dim ws As New CloudSifrarnici.CloudSifrarniciClient
         ws.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
         ws.ClientCredentials.UserName.Password = gAutoLoginPassword
@@ -90,25 +90,6 @@ Partial Module modMain
         mFirmaSettings = nove
     End Sub
 
-    ''' <summary>
-    ''' Nacin 0 snima postavku Naziv iz FirmaSettings na server, Nacin 1 je brise.
-    ''' </summary>
-    Friend Sub SnimiPromjeneFirmaSettings(ByVal Nacin As Short, ByVal Naziv As String)
-        Try
-            Dim ws = SifrarniciClient()
-            If Nacin = 1 Then
-                ws.RemoveFirmaSettings(gFirmaGUID, Naziv)
-                mFirmaSettings.Remove(Naziv)
-            ElseIf mFirmaSettings.Contains(Naziv) Then
-                Dim fs As classFirmaSettings = mFirmaSettings(Naziv)
-                ws.SaveFirmaSettings(gFirmaGUID, fs.uBazi = 0, Naziv, fs.Value1, fs.Value2)
-                fs.uBazi = 1
-            End If
-            ws.Close()
-        Catch ex As Exception
-            GlobalServiceMessage("SnimiPromjeneFirmaSettings", ex.ToString)
-        End Try
-    End Sub
 
 #End Region
 

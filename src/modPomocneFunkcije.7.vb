@@ -191,6 +191,30 @@ Partial Module modPomocneFunkcije
 
 #End Region
 
+#Region " Postavke firme "
+
+    ''' <summary>
+    ''' Nacin 0 snima postavku Naziv iz FirmaSettings na server, Nacin 1 je brise.
+    ''' </summary>
+    Friend Sub SnimiPromjeneFirmaSettings(ByVal Nacin As Short, ByVal Naziv As String)
+        Try
+            Dim ws = SifrarniciClient()
+            If Nacin = 1 Then
+                ws.RemoveFirmaSettings(gFirmaGUID, Naziv)
+                FirmaSettings.Remove(Naziv)
+            ElseIf FirmaSettings.Contains(Naziv) Then
+                Dim fs As classFirmaSettings = FirmaSettings(Naziv)
+                ws.SaveFirmaSettings(gFirmaGUID, fs.uBazi = 0, Naziv, fs.Value1, fs.Value2)
+                fs.uBazi = 1
+            End If
+            ws.Close()
+        Catch ex As Exception
+            GlobalServiceMessage("SnimiPromjeneFirmaSettings", ex.ToString)
+        End Try
+    End Sub
+
+#End Region
+
 #Region " Dijalozi "
 
     ''' <summary>
