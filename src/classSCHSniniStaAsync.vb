@@ -1,0 +1,51 @@
+''' <summary>
+''' Saves one recurring-invoice line held in a classSCHSta through CloudRMSCH on a background
+''' thread and reports the outcome to FaktureSchedule.SnimiStaEnd on the form's thread.
+''' </summary>
+Public Class classSCHSniniStaAsync
+
+    Private Delegate Sub CallClientSync(ByVal OldID As Integer, ByVal newID As Integer, ByVal sMessage As String)
+
+    Private _clientApp As FaktureSchedule
+    Private _IsNew As Boolean
+    Private _instancaKlase As classSCHSta
+
+    ''' <summary>The line's id before the save, by which the form finds its grid row.</summary>
+    Friend oldID As Integer
+
+    Sub New(ByVal _Forma As DevExpress.XtraEditors.XtraForm, ByVal isNew As Boolean, ByVal Klasa As classSCHSta, ByVal ImeForme As String)
+        _clientApp = CType(_Forma, FaktureSchedule)
+        _IsNew = isNew
+        _instancaKlase = Klasa
+    End Sub
+
+    ''' <summary>
+    ''' Copies the line into the service's data contract (same property names) and saves it as an
+    ''' ordinary line (TipStavke 0); the form gets the old id, the new id and the service's message.
+    ''' </summary>
+    Friend Sub SnimiSta()
+        Dim newID As Integer = 0
+        Dim poruka As String = String.Empty
+        Dim client As New CloudRMSCH.CloudRMSCHClient
+        client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        client.ClientCredentials.UserName.Password = gAutoLoginPassword
+        client.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRMSCH"))
+        Try
+            Dim ugovor As New CloudRMSCH.classSCHSta
+            For Each p As System.Reflection.PropertyInfo In GetType(CloudRMSCH.classSCHSta).GetProperties()
+                Dim izvor As System.Reflection.PropertyInfo = GetType(classSCHSta).GetProperty(p.Name)
+                If izvor IsNot Nothing AndAlso p.CanWrite Then p.SetValue(ugovor, izvor.GetValue(_instancaKlase, Nothing), Nothing)
+            Next
+            Dim odgovor As CloudRMSCH.SCHSnimiResponse = client.SaveSta(New CloudRMSCH.SCHSnimiStaRequest(gFirmaGUID, _IsNew, 0, ugovor))
+            client.Close()
+            newID = odgovor.newID
+            poruka = odgovor.sOdgovor
+        Catch ex As Exception
+            client.Abort()
+            poruka = ex.Message
+            GlobalServiceMessage(Me.GetType().Name & "-SnimiSta", ex.ToString)
+        End Try
+        _clientApp.Invoke(New CallClientSync(AddressOf _clientApp.SnimiStaEnd), New Object() {oldID, newID, poruka})
+    End Sub
+
+End Class
