@@ -17,26 +17,16 @@ Public Enum ENUM_YES_NO As Short
 End Enum
 
 ''' <summary>
-''' Vrsta dokumenta u DOCFLAG koloni (ista znacenja pod dva imena iz dvije forme).
+''' Ikona dokumenta u DOCFLAG koloni (iste vrijednosti koje InventuraForm upisuje).
 ''' </summary>
 Public Enum DOCFLAGS As Short
     EMPTY = 0
-    WORD = 1
     EXCEL = 2
-    PDF = 3
-    IMAGE = 4
-    ZIP = 5
-    OTHER = 6
-End Enum
-
-Public Enum DocumentFlagEnum As Short
-    Nema = DOCFLAGS.EMPTY
-    Word = DOCFLAGS.WORD
-    Excel = DOCFLAGS.EXCEL
-    PDF = DOCFLAGS.PDF
-    Image = DOCFLAGS.IMAGE
-    Zip = DOCFLAGS.ZIP
-    Ostalo = DOCFLAGS.OTHER
+    IMAGE = 3
+    PDF = 4
+    OTHER = 5
+    WORD = 6
+    ZIP = 7
 End Enum
 
 Public Enum RM_Dokumenti_INV
@@ -149,17 +139,26 @@ Public Enum EditLock
     LOCK_NG = 1
 End Enum
 
-Public Enum DOCPARENT
-    KUF = 1
-    KIF = 2
+''' <summary>
+''' Vrsta (modul) dokumenta u upravljanju dokumentima: kodovi koje classDocumentManager.Browse
+''' pretvara u folder.
+''' </summary>
+Public Enum DOCPARENT As Short
+    Firma = 0
+    GlavnaKnjiga = 1
+    KUF = GlavnaKnjiga
+    KIF = GlavnaKnjiga
+    RobnoMaterijalno = 2
+    StalnaSredstva = 5
+    Ugovori = 7
+    Tenderi = 99
+    Artikli = 100
+    Partneri = 200
+    Skladista = 300
+    Temp = 400
 End Enum
 
 Public Enum myPRIKAZTypes
     S00_Standard = 0
     S01_PrikazBezStavki = 1
-End Enum
-
-Public Enum VrsteGridovaOstaliTypes
-    Master = 0
-    Detail = 1
 End Enum
