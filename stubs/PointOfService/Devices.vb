@@ -5,7 +5,7 @@
 ' HKEY_LOCAL_MACHINE\SOFTWARE\OLEforRetail\ServiceOPOS\<device class> (POSPrinter, Scale, ...) is
 ' one device. The subkey's name is its logical name, its default value the service object name,
 ' and its value "Description" the description. Under Mono the registry is kept in files, so a run
-' or a test registers a device by writing those keys.
+' or a test registers a device by writing those keys (Mono keeps key names in lower case).
 
 Namespace Microsoft.PointOfService
 

@@ -10,7 +10,8 @@ Public Class DeviceTests
 #If DEVICE_DRIVERS Then
     ' The drivers and the till forms are still on src/NotYetBuilt.props (they wait for the module
     ' members, classPartneri and the DevExpress stand-in); define DEVICE_DRIVERS once classNSCtxt
-    ' and TouchPOSPomPrinteri are in the build.
+    ' and TouchPOSPomPrinteri are in the build. (Mono's registry keeps key names in lower case, so the
+    ' test's printer has a lower-case name.)
 
     ''' <summary>
     ''' The items of a till sale as the till's grid holds them, with the fiscal settings pointing at
@@ -57,8 +58,9 @@ Public Class DeviceTests
             Assert.Equal("", poruka)
             Dim linije As String() = File.ReadAllLines(folder & "Prodaja.txt")
             Assert.Equal("48,1,______,_,__;1;;MP-17/2026", linije(0))
-            Assert.Equal("49,1,______,_,__;1001 Kafa;11.70;2.000;2;0.00;11", linije(1))
-            Assert.Equal("49,1,______,_,__;2002 Mlijeko;2.35;1.000;2;0.00;12", linije(2))
+            Dim stopa As String = NamjestiTarifuNSC_Peldetix("E")
+            Assert.Equal("49,1,______,_,__;1001 Kafa;11.70;2.000;" & stopa & ";0.00;11", linije(1))
+            Assert.Equal("49,1,______,_,__;2002 Mlijeko;2.35;1.000;" & stopa & ";0.00;12", linije(2))
             Assert.Equal("53,1,______,_,__;0;25.75;", linije(3))
             Assert.Equal("56,1,______,_,__;", linije(4))
         Finally
@@ -69,7 +71,7 @@ Public Class DeviceTests
     <Fact>
     Public Sub TillPrinterChoiceOffersThePrintersRegisteredForOpos()
         Const KLJUC As String = "SOFTWARE\OLEforRetail\ServiceOPOS\POSPrinter\"
-        Using key = Registry.LocalMachine.CreateSubKey(KLJUC & "0KasaTest")
+        Using key = Registry.LocalMachine.CreateSubKey(KLJUC & "0kasatest")
             key.SetValue("", "KasaTestServiceObject")
         End Using
         Try
@@ -78,10 +80,10 @@ Public Class DeviceTests
                 f.Show()
                 Dim klik As MethodInfo = GetType(TouchPOSPomPrinteri).GetMethod("btnPOS1_Click", BindingFlags.NonPublic Or BindingFlags.Instance)
                 klik.Invoke(f, New Object() {Nothing, EventArgs.Empty})
-                Assert.Equal("0KasaTest", f.txtPOS1.Text)
+                Assert.Equal("0kasatest", f.txtPOS1.Text)
             End Using
         Finally
-            Registry.LocalMachine.DeleteSubKeyTree(KLJUC & "0KasaTest", False)
+            Registry.LocalMachine.DeleteSubKeyTree(KLJUC & "0kasatest", False)
         End Try
     End Sub
 #End If
