@@ -3,7 +3,7 @@
 ''' then copies it into the printer's out folder: Racun.txt for a receipt, Komanda.txt for every
 ''' other command. Each line is "KEY:fields", the fields separated by ";". The printer answers in a
 ''' .eln file in the in folder with "BF:" and the receipt number, "RF:" and the refund number, or
-''' "ERROR:" and the reason (read by POSForm, TouchPOSForm and FakturePrintForm).
+''' "ERROR:" and the reason (read by TouchPOSForm and FakturePrintForm).
 ''' Both files have fixed names, so calls must not overlap.
 ''' </summary>
 Public Class classERPTXT

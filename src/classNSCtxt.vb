@@ -3,8 +3,8 @@
 ''' it into the printer's out folder: Prodaja.txt for a receipt, Komande.txt for every other
 ''' command. Each line is one command, "code,1,______,_,__;" followed by its fields separated by
 ''' ";", the same layout as the F-Link files (classFLink) with the printer's numeric command codes.
-''' The printer answers in Odgovor.txt in the in folder; POSForm, TouchPOSForm and FakturePrintForm
-''' read the receipt number from the reply to command 56 there.
+''' The printer answers in Odgovor.txt in the in folder; TouchPOSForm and FakturePrintForm read
+''' the receipt number from the reply to command 56 there.
 ''' Both files have fixed names, so calls must not overlap.
 ''' </summary>
 Public Class classNSCtxt
