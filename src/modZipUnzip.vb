@@ -690,7 +690,7 @@ Module modZipUnzip
                             classGKDnevni.cacheSchema_Datum = System.IO.File.GetLastWriteTime(FajlDS)
                         Case cacheTablice.tblArtikli.ToString
                             classArtikal.cacheArtikli_Datum = System.IO.File.GetLastWriteTime(FajlDS)
-                        Case cacheTablice.tblArtikliBarKodovi.ToString
+                        Case cacheTablice.tblArtikalBarKodovi.ToString
                             classArtikal.cacheArtikalBarkodovi_Datum = System.IO.File.GetLastWriteTime(FajlDS)
                         Case cacheTablice.tblSklad.ToString
                             classSklad.cacheSklad_Datum = System.IO.File.GetLastWriteTime(FajlDS)
