@@ -1,6 +1,7 @@
 ' Stand-in for the DevExpress namespace DevExpress.Spreadsheet: only the types and members that LineWin uses, on Windows Forms.
 ' A workbook keeps its sheets and cell values in memory. xlsx files are read and written through
-' ClosedXML, xls files are read through ExcelDataReader, csv files are read and written here.
+' ClosedXML, xls files are read through ExcelDataReader; xls is written (and read back) as an Excel
+' 2003 XML workbook, which Excel opens; csv files are read and written here.
 Imports System.Globalization
 Imports System.IO
 Imports System.Text
@@ -423,9 +424,12 @@ Namespace DevExpress.Spreadsheet
         Friend Sub LoadDocument(path As String)
             Dim sheets As New List(Of Worksheet)
             Dim activeIndex As Integer = 0
-            Select Case FormatOf(path, DocumentFormat.Xlsx)
+            Dim format As DocumentFormat = FormatOf(path, DocumentFormat.Xlsx)
+            Dim kind As String = If(format = DocumentFormat.Xls, XlsKind(path), "")
+            If kind = "zip" Then format = DocumentFormat.Xlsx
+            Select Case format
                 Case DocumentFormat.Xlsx
-                    Using wb As New ClosedXML.Excel.XLWorkbook(path)
+                    Using stream As FileStream = File.Open(path, FileMode.Open, FileAccess.Read, FileShare.ReadWrite), wb As New ClosedXML.Excel.XLWorkbook(stream)
                         For Each xs In wb.Worksheets
                             Dim ws As New Worksheet(Me, xs.Name)
                             If xs.TabActive Then activeIndex = sheets.Count
@@ -446,6 +450,10 @@ Namespace DevExpress.Spreadsheet
                         Next
                     End Using
                 Case DocumentFormat.Xls
+                    If kind = "xml" Then
+                        sheets = ReadSpreadsheetMl(path)
+                        Exit Select
+                    End If
                     Using stream As FileStream = File.Open(path, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
                         Using reader = ExcelDataReader.ExcelReaderFactory.CreateBinaryReader(stream)
                             Do
@@ -506,10 +514,12 @@ Namespace DevExpress.Spreadsheet
                                 End If
                             Next
                         Next
-                        wb.SaveAs(path)
+                        Using stream As FileStream = File.Create(path)
+                            wb.SaveAs(stream)
+                        End Using
                     End Using
                 Case DocumentFormat.Xls
-                    Throw New NotSupportedException("Saving in the xls format is not available; save as xlsx or csv.")
+                    WriteSpreadsheetMl(path)
                 Case DocumentFormat.Csv
                     Dim sep As Char = Options.Export.Csv.ValueSeparator
                     Dim ws As Worksheet = Worksheets.ActiveWorksheet
@@ -529,6 +539,75 @@ Namespace DevExpress.Spreadsheet
                     File.WriteAllText(path, sb.ToString(), Options.Export.Csv.Encoding)
             End Select
             Options.Save.CurrentFileName = path
+        End Sub
+
+        Private Const SpreadsheetMlNs As String = "urn:schemas-microsoft-com:office:spreadsheet"
+
+        ''' <summary>What an .xls file really holds: "zip" (an xlsx), "xml" (an Excel 2003 XML sheet) or "biff".</summary>
+        Private Shared Function XlsKind(path As String) As String
+            Dim head(3) As Byte
+            Using s As FileStream = File.Open(path, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
+                s.Read(head, 0, 4)
+            End Using
+            If head(0) = &H50 AndAlso head(1) = &H4B Then Return "zip"
+            If head(0) = AscW("<"c) OrElse (head(0) = &HEF AndAlso head(1) = &HBB AndAlso head(2) = &HBF) Then Return "xml"
+            Return "biff"
+        End Function
+
+        ''' <summary>The sheets of an Excel 2003 XML workbook (the form in which xls is saved here).</summary>
+        Private Function ReadSpreadsheetMl(path As String) As List(Of Worksheet)
+            Dim ss As Xml.Linq.XNamespace = SpreadsheetMlNs
+            Dim sheets As New List(Of Worksheet)
+            For Each xs In Xml.Linq.XDocument.Load(path).Root.Elements(ss + "Worksheet")
+                Dim ws As New Worksheet(Me, CStr(xs.Attribute(ss + "Name")))
+                Dim r As Integer = -1
+                For Each xr In xs.Descendants(ss + "Row")
+                    Dim ri = xr.Attribute(ss + "Index")
+                    r = If(ri Is Nothing, r + 1, CInt(ri.Value) - 1)
+                    Dim c As Integer = -1
+                    For Each xc In xr.Elements(ss + "Cell")
+                        Dim ci = xc.Attribute(ss + "Index")
+                        c = If(ci Is Nothing, c + 1, CInt(ci.Value) - 1)
+                        Dim data = xc.Element(ss + "Data")
+                        If data Is Nothing OrElse data.Value = "" Then Continue For
+                        Dim raw As Object = data.Value
+                        Select Case CStr(data.Attribute(ss + "Type"))
+                            Case "Number" : raw = Double.Parse(data.Value, CultureInfo.InvariantCulture)
+                            Case "DateTime" : raw = Date.Parse(data.Value, CultureInfo.InvariantCulture)
+                            Case "Boolean" : raw = data.Value = "1"
+                        End Select
+                        ws.Values(r * Worksheet.ColumnLimit + c) = raw
+                    Next
+                Next
+                sheets.Add(ws)
+            Next
+            Return sheets
+        End Function
+
+        Private Sub WriteSpreadsheetMl(path As String)
+            Dim ss As Xml.Linq.XNamespace = SpreadsheetMlNs
+            Dim book As New Xml.Linq.XElement(ss + "Workbook", New Xml.Linq.XAttribute(Xml.Linq.XNamespace.Xmlns + "ss", SpreadsheetMlNs))
+            For Each ws In Worksheets.List
+                Dim table As New Xml.Linq.XElement(ss + "Table")
+                For Each rowGroup In ws.Values.GroupBy(Function(kv) kv.Key \ Worksheet.ColumnLimit).OrderBy(Function(g) g.Key)
+                    Dim row As New Xml.Linq.XElement(ss + "Row", New Xml.Linq.XAttribute(ss + "Index", rowGroup.Key + 1))
+                    For Each kv In rowGroup.OrderBy(Function(x) x.Key)
+                        Dim type As String = "String", text As String = New CellValue(kv.Value).ToString()
+                        Select Case Worksheet.KindOf(kv.Value)
+                            Case CellValueType.Numeric : type = "Number" : text = Convert.ToString(kv.Value, CultureInfo.InvariantCulture)
+                            Case CellValueType.DateTime : type = "DateTime" : text = CDate(kv.Value).ToString("yyyy-MM-ddTHH:mm:ss", CultureInfo.InvariantCulture)
+                            Case CellValueType.Boolean : type = "Boolean" : text = If(CBool(kv.Value), "1", "0")
+                        End Select
+                        row.Add(New Xml.Linq.XElement(ss + "Cell", New Xml.Linq.XAttribute(ss + "Index", kv.Key Mod Worksheet.ColumnLimit + 1),
+                                                      New Xml.Linq.XElement(ss + "Data", New Xml.Linq.XAttribute(ss + "Type", type), text)))
+                    Next
+                    table.Add(row)
+                Next
+                book.Add(New Xml.Linq.XElement(ss + "Worksheet", New Xml.Linq.XAttribute(ss + "Name", ws.Name), table))
+            Next
+            Dim doc As New Xml.Linq.XDocument(New Xml.Linq.XDeclaration("1.0", "utf-8", Nothing),
+                                              New Xml.Linq.XProcessingInstruction("mso-application", "progid=""Excel.Sheet"""), book)
+            doc.Save(path)
         End Sub
 
         Private Shared Iterator Function ReadCsv(text As String, sep As Char) As IEnumerable(Of List(Of String))
