@@ -646,7 +646,7 @@ Namespace DevExpress.XtraScheduler
         Protected Overrides Sub OnDoubleClick(e As EventArgs)
             MyBase.OnDoubleClick(e)
             If selectedItems.Count > 0 Then
-                OpenAppointment(selectedItems(0))
+                If OptionsCustomization.AllowAppointmentEdit <> UsedAppointmentType.None Then OpenAppointment(selectedItems(0))
             ElseIf OptionsCustomization.AllowAppointmentCreate <> UsedAppointmentType.None Then
                 OpenAppointment(NewAppointment())
             End If
@@ -659,7 +659,6 @@ Namespace DevExpress.XtraScheduler
         End Function
 
         Private Sub OpenAppointment(a As Appointment)
-            If OptionsCustomization.AllowDisplayAppointmentForm = AllowDisplayAppointmentForm.Never AndAlso EditAppointmentFormShowingEvent Is Nothing Then Return
             RaiseEvent EditAppointmentFormShowing(Me, New AppointmentFormEventArgs(a))
         End Sub
 
@@ -766,6 +765,7 @@ Namespace DevExpress.XtraScheduler
             End Property
         End Class
 
+        ''' <summary>Allow* values other than None (the program sets only None; -1 stands for "not restricted").</summary>
         Public Class CustomizationOptions
             Public Property AllowAppointmentCopy As UsedAppointmentType
             Public Property AllowAppointmentDelete As UsedAppointmentType
@@ -774,8 +774,8 @@ Namespace DevExpress.XtraScheduler
             Public Property AllowAppointmentMultiSelect As Boolean
             Public Property AllowAppointmentResize As UsedAppointmentType
             Public Property AllowAppointmentCreate As UsedAppointmentType = CType(-1, UsedAppointmentType)
-            Public Property AllowAppointmentEdit As UsedAppointmentType
-            Public Property AllowDisplayAppointmentForm As AllowDisplayAppointmentForm = CType(-1, AllowDisplayAppointmentForm)
+            Public Property AllowAppointmentEdit As UsedAppointmentType = CType(-1, UsedAppointmentType)
+            Public Property AllowDisplayAppointmentForm As AllowDisplayAppointmentForm
             Public Property AllowInplaceEditor As UsedAppointmentType
         End Class
 

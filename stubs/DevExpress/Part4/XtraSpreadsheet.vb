@@ -35,6 +35,7 @@ Namespace DevExpress.XtraSpreadsheet
             AddHandler grid.CellValuePushed, AddressOf Grid_CellValuePushed
             AddHandler grid.SelectionChanged, AddressOf Grid_SelectionChanged
             AddHandler grid.RowPostPaint, AddressOf Grid_RowPostPaint
+            AddHandler grid.KeyDown, AddressOf Grid_KeyDown
             AddHandler tabs.SelectedIndexChanged, AddressOf Tabs_SelectedIndexChanged
             ShowSheet()
         End Sub
@@ -227,6 +228,30 @@ Namespace DevExpress.XtraSpreadsheet
             Dim bounds As New Rectangle(e.RowBounds.Left, e.RowBounds.Top, grid.RowHeadersWidth, e.RowBounds.Height)
             TextRenderer.DrawText(e.Graphics, (e.RowIndex + 1).ToString(), grid.RowHeadersDefaultCellStyle.Font, bounds,
                                   grid.RowHeadersDefaultCellStyle.ForeColor, TextFormatFlags.VerticalCenter Or TextFormatFlags.Right)
+        End Sub
+
+        ''' <summary>Ctrl+V puts clipboard text (tab-separated columns, one row per line) from the current cell on.</summary>
+        Private Sub Grid_KeyDown(sender As Object, e As KeyEventArgs)
+            If Not (e.Control AndAlso e.KeyCode = Keys.V) OrElse shownSheet Is Nothing OrElse grid.CurrentCell Is Nothing OrElse Not Clipboard.ContainsText() Then Return
+            e.Handled = True
+            Dim top As Integer = grid.CurrentCell.RowIndex, left As Integer = grid.CurrentCell.ColumnIndex
+            Dim lines As String() = Clipboard.GetText().Replace(vbCr, "").TrimEnd(ControlChars.Lf).Split(ControlChars.Lf)
+            book.BeginChange()
+            Try
+                For r As Integer = 0 To lines.Length - 1
+                    Dim fields As String() = lines(r).Split(ControlChars.Tab)
+                    For c As Integer = 0 To fields.Length - 1
+                        Dim d As Double
+                        If Double.TryParse(fields(c), Globalization.NumberStyles.Float, Globalization.CultureInfo.CurrentCulture, d) Then
+                            shownSheet.SetRaw(top + r, left + c, d)
+                        Else
+                            shownSheet.SetRaw(top + r, left + c, fields(c))
+                        End If
+                    Next
+                Next
+            Finally
+                book.EndChange()
+            End Try
         End Sub
 
         Private Sub Tabs_SelectedIndexChanged(sender As Object, e As EventArgs)
