@@ -17,6 +17,7 @@ Namespace DevExpress.XtraSpreadsheet
         Private updateDepth As Integer
         Private shownSheet As Worksheet
         Private syncing As Boolean
+        Private userSelecting As Boolean
 
         Public Sub New()
             grid.Dock = DockStyle.Fill
@@ -36,6 +37,9 @@ Namespace DevExpress.XtraSpreadsheet
             AddHandler grid.SelectionChanged, AddressOf Grid_SelectionChanged
             AddHandler grid.RowPostPaint, AddressOf Grid_RowPostPaint
             AddHandler grid.KeyDown, AddressOf Grid_KeyDown
+            AddHandler grid.MouseDown, Sub() userSelecting = True
+            AddHandler grid.MouseUp, Sub() userSelecting = False
+            AddHandler grid.KeyUp, Sub() userSelecting = False
             AddHandler tabs.SelectedIndexChanged, AddressOf Tabs_SelectedIndexChanged
             ShowSheet()
         End Sub
@@ -144,6 +148,7 @@ Namespace DevExpress.XtraSpreadsheet
             syncing = True
             Try
                 grid.ClearSelection()
+                If range.RowCount * range.ColumnCount > 5000 Then Return    ' too many grid cells to mark one by one; the sheet keeps the range
                 For r As Integer = range.TopRow To Math.Min(range.TopRow + range.RowCount, grid.RowCount) - 1
                     For c As Integer = range.LeftColumn To Math.Min(range.LeftColumn + range.ColumnCount, grid.ColumnCount) - 1
                         grid(c, r).Selected = True
@@ -201,18 +206,18 @@ Namespace DevExpress.XtraSpreadsheet
         ''' <summary>An edited cell keeps a number as a number and anything else as text.</summary>
         Private Sub Grid_CellValuePushed(sender As Object, e As DataGridViewCellValueEventArgs)
             If shownSheet Is Nothing Then Return
-            Dim text As String = Convert.ToString(e.Value)
-            Dim d As Double
-            If Double.TryParse(text, Globalization.NumberStyles.Float, Globalization.CultureInfo.CurrentCulture, d) Then
-                shownSheet.SetRaw(e.RowIndex, e.ColumnIndex, d)
-            Else
-                shownSheet.SetRaw(e.RowIndex, e.ColumnIndex, text)
-            End If
+            shownSheet.SetRaw(e.RowIndex, e.ColumnIndex, Typed(Convert.ToString(e.Value)))
         End Sub
 
-        ''' <summary>The sheet's Selection follows the cells selected in the grid.</summary>
+        Private Shared Function Typed(text As String) As Object
+            Dim d As Double
+            If Double.TryParse(text, Globalization.NumberStyles.Float, Globalization.CultureInfo.CurrentCulture, d) Then Return d
+            Return text
+        End Function
+
+        ''' <summary>The sheet's Selection follows the cells the user selects in the grid (not selection changes the grid makes itself).</summary>
         Private Sub Grid_SelectionChanged(sender As Object, e As EventArgs)
-            If syncing OrElse shownSheet Is Nothing OrElse grid.SelectedCells.Count = 0 Then Return
+            If syncing OrElse Not userSelecting OrElse shownSheet Is Nothing OrElse grid.SelectedCells.Count = 0 Then Return
             Dim cells = grid.SelectedCells.Cast(Of DataGridViewCell)()
             Dim top As Integer = cells.Min(Function(c) c.RowIndex), left As Integer = cells.Min(Function(c) c.ColumnIndex)
             Dim bottom As Integer = cells.Max(Function(c) c.RowIndex), right As Integer = cells.Max(Function(c) c.ColumnIndex)
@@ -232,6 +237,7 @@ Namespace DevExpress.XtraSpreadsheet
 
         ''' <summary>Ctrl+V puts clipboard text (tab-separated columns, one row per line) from the current cell on.</summary>
         Private Sub Grid_KeyDown(sender As Object, e As KeyEventArgs)
+            userSelecting = True
             If Not (e.Control AndAlso e.KeyCode = Keys.V) OrElse shownSheet Is Nothing OrElse grid.CurrentCell Is Nothing OrElse Not Clipboard.ContainsText() Then Return
             e.Handled = True
             Dim top As Integer = grid.CurrentCell.RowIndex, left As Integer = grid.CurrentCell.ColumnIndex
@@ -241,12 +247,7 @@ Namespace DevExpress.XtraSpreadsheet
                 For r As Integer = 0 To lines.Length - 1
                     Dim fields As String() = lines(r).Split(ControlChars.Tab)
                     For c As Integer = 0 To fields.Length - 1
-                        Dim d As Double
-                        If Double.TryParse(fields(c), Globalization.NumberStyles.Float, Globalization.CultureInfo.CurrentCulture, d) Then
-                            shownSheet.SetRaw(top + r, left + c, d)
-                        Else
-                            shownSheet.SetRaw(top + r, left + c, fields(c))
-                        End If
+                        shownSheet.SetRaw(top + r, left + c, Typed(fields(c)))
                     Next
                 Next
             Finally
