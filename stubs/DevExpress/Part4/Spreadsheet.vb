@@ -357,7 +357,7 @@ Namespace DevExpress.Spreadsheet
         Friend Event Changed As EventHandler
         Friend Event SelectionSet As EventHandler
 
-        Public Sub New()
+        Friend Sub New()
             Worksheets = New WorksheetCollection(Me)
             Worksheets.List.Add(New Worksheet(Me, "Sheet1"))
         End Sub

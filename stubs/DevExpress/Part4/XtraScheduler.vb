@@ -89,30 +89,39 @@ Namespace DevExpress.XtraScheduler
 
 #Region "Storage"
 
-    Public Class AppointmentCustomFieldMapping
+    ''' <summary>A custom field: its name and the data column it is read from.</summary>
+    Public MustInherit Class CustomFieldMapping
         Friend ReadOnly Name As String
         Friend ReadOnly Member As String
 
-        Public Sub New(name As String, member As String, valueType As FieldValueType)
+        Protected Sub New(name As String, member As String)
             Me.Name = name
             Me.Member = member
         End Sub
     End Class
 
-    Public Class ResourceCustomFieldMapping
-        Inherits AppointmentCustomFieldMapping
+    Public Class AppointmentCustomFieldMapping
+        Inherits CustomFieldMapping
 
         Public Sub New(name As String, member As String, valueType As FieldValueType)
-            MyBase.New(name, member, valueType)
+            MyBase.New(name, member)
+        End Sub
+    End Class
+
+    Public Class ResourceCustomFieldMapping
+        Inherits CustomFieldMapping
+
+        Public Sub New(name As String, member As String, valueType As FieldValueType)
+            MyBase.New(name, member)
         End Sub
     End Class
 
     ''' <summary>Data-bound items of a storage: a row of DataSource read through the mappings.</summary>
     Public MustInherit Class StorageItem
         Friend ReadOnly Row As DataRow
-        Private ReadOnly customMappings As List(Of AppointmentCustomFieldMapping)
+        Private ReadOnly customMappings As List(Of CustomFieldMapping)
 
-        Friend Sub New(row As DataRow, customMappings As List(Of AppointmentCustomFieldMapping))
+        Friend Sub New(row As DataRow, customMappings As List(Of CustomFieldMapping))
             Me.Row = row
             Me.customMappings = customMappings
         End Sub
@@ -226,7 +235,7 @@ Namespace DevExpress.XtraScheduler
         End Sub
 
         Public ReadOnly Property Mappings As New AppointmentMappings
-        Public ReadOnly Property CustomFieldMappings As New List(Of AppointmentCustomFieldMapping)
+        Public ReadOnly Property CustomFieldMappings As New List(Of CustomFieldMapping)
 
         Public Property DataSource As Object
             Get
@@ -252,7 +261,7 @@ Namespace DevExpress.XtraScheduler
         End Sub
 
         Public ReadOnly Property Mappings As New ResourceMappings
-        Public ReadOnly Property CustomFieldMappings As New List(Of AppointmentCustomFieldMapping)
+        Public ReadOnly Property CustomFieldMappings As New List(Of CustomFieldMapping)
 
         Public Property DataSource As Object
             Get
