@@ -18,6 +18,7 @@ Namespace DevExpress.XtraSpreadsheet
         Private shownSheet As Worksheet
         Private syncing As Boolean
         Private userSelecting As Boolean
+        Private refreshPending As Boolean
 
         Public Sub New()
             grid.Dock = DockStyle.Fill
@@ -138,8 +139,19 @@ Namespace DevExpress.XtraSpreadsheet
             If updateDepth = 0 Then ShowSheet()
         End Sub
 
+        ''' <summary>Changes are shown once the calls that made them are done (one repaint for many cell writes).</summary>
         Private Sub Book_Changed(sender As Object, e As EventArgs) Handles book.Changed
-            If updateDepth = 0 Then ShowSheet()
+            If updateDepth > 0 OrElse refreshPending OrElse Not IsHandleCreated Then Return
+            refreshPending = True
+            BeginInvoke(New MethodInvoker(Sub()
+                                              refreshPending = False
+                                              If updateDepth = 0 Then ShowSheet()
+                                          End Sub))
+        End Sub
+
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            ShowSheet()
         End Sub
 
         Private Sub Book_SelectionSet(sender As Object, e As EventArgs) Handles book.SelectionSet
