@@ -95,6 +95,11 @@ Namespace DevExpress.XtraScheduler.UI
         End Class
 
         Private Sub Info_Changed(sender As Object, e As EventArgs) Handles info.Changed
+            ShowValues()
+        End Sub
+
+        ''' <summary>Fills the editors from RecurrenceInfo (their change events then store nothing back).</summary>
+        Protected Sub ShowValues()
             If loading Then Return
             loading = True
             Try
@@ -164,7 +169,7 @@ Namespace DevExpress.XtraScheduler.UI
                 Controls.Add(box)
             Next
             AddHandler weeks.ValueChanged, Sub() Store(Sub(i) i.Periodicity = CInt(weeks.Value))
-            ShowInfo()
+            ShowValues()
         End Sub
 
         Protected Overrides Sub ShowInfo()
@@ -203,7 +208,7 @@ Namespace DevExpress.XtraScheduler.UI
             AddHandler weekOfMonth.SelectedIndexChanged, Sub() Store(AddressOf StoreWeek)
             AddHandler weekDay.SelectedIndexChanged, Sub() Store(AddressOf StoreWeek)
             Width = 420
-            ShowInfo()
+            ShowValues()
         End Sub
 
         Private Sub StoreWeek(i As RecurrenceInfo)
