@@ -760,16 +760,17 @@ Namespace DevExpress.XtraScheduler
             Public Property FirstVisibleResourceIndex As Integer
         End Class
 
+        ''' <summary>Start and Duration; End follows them (moving Start keeps the duration).</summary>
         Public Class TimeInterval
             Public Property Start As Date
-            Public Property [End] As Date
-
             Public Property Duration As TimeSpan
+
+            Public Property [End] As Date
                 Get
-                    Return [End] - Start
+                    Return If(Date.MaxValue - Start < Duration, Date.MaxValue, Start + Duration)
                 End Get
-                Set(value As TimeSpan)
-                    [End] = Start + value
+                Set(value As Date)
+                    Duration = value - Start
                 End Set
             End Property
         End Class
