@@ -34,11 +34,11 @@ Namespace DevExpress.XtraReports.UI
         Private rowKey As Integer
         Private nextRun As Integer
         Private breakPending As Boolean
-        Private inPageBand As Boolean
         Private reportHeaderOnFirstPage As Boolean
         Private ReadOnly repeating As New List(Of GroupHeaderBand)
         Private ReadOnly runKeys As New Dictionary(Of Band, Integer)
         Private ReadOnly entries As New Dictionary(Of Band, Integer)
+        Private ReadOnly opened As New Dictionary(Of GroupHeaderBand, Integer)
         Private cancelled As New HashSet(Of XRControl)
         ' multi-column detail: current column, top and height of the current line of columns
         Private colIndex As Integer, colTop, colHeight As Single
@@ -225,6 +225,16 @@ Namespace DevExpress.XtraReports.UI
                             last += 1
                         End While
                         lvl.GroupStart(g) = i : lvl.GroupEnd(g) = last
+                        ' a page break before a group footer starts each group after the first on a new page
+                        ' (GKObrJed3Report sets it when each group is to print separately)
+                        Dim count As Integer = 0
+                        opened.TryGetValue(g, count)
+                        opened(g) = count + 1
+                        Dim f = FooterOf(footers, g)
+                        If f IsNot Nothing AndAlso f.Visible AndAlso (f.PageBreak = PageBreak.BeforeBand OrElse (f.PageBreak = PageBreak.BeforeBandExceptFirstEntry AndAlso count > 0)) Then
+                            FlushColumns()
+                            If y > contentTop Then BreakPage()
+                        End If
                         runKeys(g) = nextRun : nextRun += 1
                         repeating.Remove(g)
                         PrintBand(g)
@@ -274,7 +284,6 @@ Namespace DevExpress.XtraReports.UI
             Next
             colIndex = 0
             y = mT
-            inPageBand = True
             If topMargin IsNot Nothing AndAlso topMargin.Controls.Count > 0 Then PlaceAt(topMargin, 0, 0)
             If pageHeader IsNot Nothing AndAlso Not (pageHeader.PrintOn = PrintOnPages.NotWithReportHeader AndAlso pages.Count = 1 AndAlso reportHeaderOnFirstPage) Then
                 If pageHeader.Visible AndAlso pageHeader.OnBeforePrint() AndAlso pageHeader.Visible Then y += PlaceAt(pageHeader, 0, y)
@@ -282,16 +291,13 @@ Namespace DevExpress.XtraReports.UI
             For Each g In repeating.ToList()
                 y += PlaceAt(g, 0, y)
             Next
-            inPageBand = False
             contentTop = y
         End Sub
 
         Private Sub EndPage()
             FlushColumns()
-            inPageBand = True
             If pageFooter IsNot Nothing AndAlso pageFooter.Visible AndAlso pageFooter.OnBeforePrint() AndAlso pageFooter.Visible Then PlaceAt(pageFooter, 0, pageH - mB - pageFooter.HeightF)
             If bottomMargin IsNot Nothing AndAlso bottomMargin.Controls.Count > 0 Then PlaceAt(bottomMargin, 0, pageH - mB)
-            inPageBand = False
         End Sub
 
         Private Sub BreakPage()
@@ -329,7 +335,7 @@ Namespace DevExpress.XtraReports.UI
             Dim colW As Single
             Dim cols = If(TypeOf b Is DetailBand, Columns(CType(b, DetailBand), colW), 1)
             If cols = 1 Then FlushColumns()
-            If (b.PageBreak = PageBreak.BeforeBand AndAlso y > contentTop) OrElse (b.PageBreak = PageBreak.BeforeBandExceptFirstEntry AndAlso count > 0) Then
+            If Not TypeOf b Is GroupFooterBand AndAlso ((b.PageBreak = PageBreak.BeforeBand AndAlso y > contentTop) OrElse (b.PageBreak = PageBreak.BeforeBandExceptFirstEntry AndAlso count > 0)) Then
                 FlushColumns()
                 BreakPage()
             End If
