@@ -28,6 +28,7 @@ Namespace DevExpress.XtraPrinting
         Public BorderWidth As Single = 0.75!
         Public DashStyle As DashStyle = DashStyle.Solid
         Public Alignment As TextAlignment
+        Public Angle As Single
         Public WordWrap As Boolean = True
         Public PadLeft, PadRight, PadTop, PadBottom As Single
         Public Image As Image
@@ -115,7 +116,19 @@ Namespace DevExpress.XtraPrinting
                             Dim r = toPx(New RectangleF(it.Bounds.X + it.PadLeft, it.Bounds.Y + it.PadTop, it.Bounds.Width - it.PadLeft - it.PadRight, it.Bounds.Height - it.PadTop - it.PadBottom))
                             Using b As New SolidBrush(it.ForeColor), f = StringFormatFor(it.Alignment, it.WordWrap),
                                   font As New Font(it.Font.FontFamily, it.Font.SizeInPoints * scale, it.Font.Style, GraphicsUnit.Pixel)
-                                g.DrawString(text, font, b, r, f)
+                                If it.Angle = 0 Then
+                                    g.DrawString(text, font, b, r, f)
+                                Else
+                                    ' turned text is laid out in a box turned with it, around the control's centre
+                                    Dim state = g.Save()
+                                    g.SetClip(toPx(it.Bounds), Drawing2D.CombineMode.Intersect)
+                                    g.TranslateTransform(r.X + r.Width / 2, r.Y + r.Height / 2)
+                                    g.RotateTransform(-it.Angle)
+                                    Dim turned = CInt(Math.Abs(it.Angle)) Mod 180 = 90
+                                    Dim w = If(turned, r.Height, r.Width), h = If(turned, r.Width, r.Height)
+                                    g.DrawString(text, font, b, New RectangleF(-w / 2, -h / 2, w, h), f)
+                                    g.Restore(state)
+                                End If
                             End Using
                         End If
                         DrawBorders(g, it, toPx(it.Bounds), scale)

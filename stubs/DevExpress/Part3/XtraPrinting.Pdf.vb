@@ -81,7 +81,16 @@ Namespace DevExpress.XtraPrinting
         ''' <summary>Text wrapped to the item's width and placed by its alignment.</summary>
         Private Sub DrawText(g As XGraphics, it As PageItem, text As String)
             Dim font = ToXFont(it.Font)
-            Dim r As New RectangleF(it.Bounds.X + it.PadLeft, it.Bounds.Y + it.PadTop, it.Bounds.Width - it.PadLeft - it.PadRight, it.Bounds.Height - it.PadTop - it.PadBottom)
+            Dim box = it.Bounds
+            Dim state = g.Save()
+            g.IntersectClip(New XRect(box.X, box.Y, Math.Max(0, box.Width), Math.Max(0, box.Height)))
+            If it.Angle <> 0 Then
+                ' turned text is laid out in a box turned with it, around the control's centre
+                g.TranslateTransform(box.X + box.Width / 2, box.Y + box.Height / 2)
+                g.RotateTransform(-it.Angle)
+                If CInt(Math.Abs(it.Angle)) Mod 180 = 90 Then box = New RectangleF(-box.Height / 2, -box.Width / 2, box.Height, box.Width) Else box = New RectangleF(-box.Width / 2, -box.Height / 2, box.Width, box.Height)
+            End If
+            Dim r As New RectangleF(box.X + it.PadLeft, box.Y + it.PadTop, box.Width - it.PadLeft - it.PadRight, box.Height - it.PadTop - it.PadBottom)
             Dim lines = PageRenderer.WrapLines(text, r.Width, it.WordWrap, Function(s) CSng(g.MeasureString(s, font).Width))
             Dim lineH As Single = CSng(font.GetHeight())
             Dim sf = PageRenderer.StringFormatFor(it.Alignment, it.WordWrap)
@@ -89,8 +98,6 @@ Namespace DevExpress.XtraPrinting
             If sf.LineAlignment = StringAlignment.Center Then y = r.Y + (r.Height - lineH * lines.Count) / 2
             If sf.LineAlignment = StringAlignment.Far Then y = r.Bottom - lineH * lines.Count
             Dim brush As New XSolidBrush(ToXColor(it.ForeColor))
-            Dim state = g.Save()
-            g.IntersectClip(New XRect(it.Bounds.X, it.Bounds.Y, Math.Max(0, it.Bounds.Width), Math.Max(0, it.Bounds.Height)))
             For Each line In lines
                 Dim w = CSng(g.MeasureString(line, font).Width)
                 Dim x As Single = r.X

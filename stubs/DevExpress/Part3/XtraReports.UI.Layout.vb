@@ -660,7 +660,7 @@ Namespace DevExpress.XtraReports.UI
             If c.BorderDashStyle = BorderDashStyle.Dash Then dash = DashStyle.Dash
             Return New PageItem With {.Kind = ItemKind.Text, .Bounds = New RectangleF(r.X * k, r.Y * k, r.Width * k, r.Height * k), .Text = text, .Font = c.Font,
                 .ForeColor = c.ForeColor, .BackColor = c.BackColor, .Borders = c.Borders, .BorderColor = c.BorderColor, .BorderWidth = c.BorderWidth * 0.75!, .DashStyle = dash,
-                .Alignment = c.TextAlignment, .WordWrap = c.WordWrap, .PadLeft = pad.Left * pk, .PadRight = pad.Right * pk, .PadTop = pad.Top * pk, .PadBottom = pad.Bottom * pk}
+                .Alignment = c.TextAlignment, .WordWrap = c.WordWrap, .Angle = If(TypeOf c Is XRLabel, CType(c, XRLabel).Angle, 0), .PadLeft = pad.Left * pk, .PadRight = pad.Right * pk, .PadTop = pad.Top * pk, .PadBottom = pad.Bottom * pk}
         End Function
 
         ''' <summary>Renders a control at an offset (report units) into items; returns how much it grew, or -1 when it does not print.</summary>
@@ -752,7 +752,7 @@ Namespace DevExpress.XtraReports.UI
         Private Function AddText(c As XRControl, text As String, r As RectangleF, items As List(Of PageItem)) As Single
             Dim it = TextItem(c, text, r)
             Dim grow As Single = 0
-            If c.CanGrow AndAlso Not String.IsNullOrEmpty(text) Then
+            If c.CanGrow AndAlso Not String.IsNullOrEmpty(text) AndAlso it.Angle = 0 Then
                 Dim need = PageRenderer.MeasureHeight(text, it.Font, it.Bounds.Width - it.PadLeft - it.PadRight, c.WordWrap) + it.PadTop + it.PadBottom
                 If need > it.Bounds.Height + 0.5 Then
                     grow = (need - it.Bounds.Height) / k
