@@ -263,7 +263,8 @@ Namespace DevExpress.XtraReports.UI
             End If
             Dim rf = owner.Bands.OfType(Of ReportFooterBand).FirstOrDefault()
             PrintBand(rf, atBottom:=rf IsNot Nothing AndAlso rf.PrintAtBottom)
-            levels.Remove(lvl)
+            ' the report's own rows stay for the last page footer
+            If owner IsNot R Then levels.Remove(lvl)
         End Sub
 
         Private Shared Function FooterOf(footers As List(Of GroupFooterBand), g As GroupHeaderBand) As GroupFooterBand
