@@ -40,8 +40,9 @@ Namespace DevExpress.XtraReports.UI
         Private ReadOnly entries As New Dictionary(Of Band, Integer)
         Private ReadOnly opened As New Dictionary(Of GroupHeaderBand, Integer)
         Private cancelled As New HashSet(Of XRControl)
-        ' multi-column detail: current column, top and height of the current line of columns
-        Private colIndex As Integer, colTop, colHeight As Single
+        ' multi-column detail: current column, top and height of the current line of columns;
+        ' down then across: whether columns are being filled and how far down the current one is
+        Private colIndex As Integer, colTop, colHeight, colY As Single, downActive As Boolean
 
         Public Sub New(report As XtraReport)
             R = report
@@ -307,8 +308,9 @@ Namespace DevExpress.XtraReports.UI
         End Sub
 
         Private Sub FlushColumns()
-            If colIndex > 0 Then y = colTop + colHeight
+            If colIndex > 0 OrElse downActive Then y = colTop + colHeight
             colIndex = 0
+            downActive = False
         End Sub
 
         ''' <summary>Columns of a multi-column detail band, and their width.</summary>
@@ -342,7 +344,22 @@ Namespace DevExpress.XtraReports.UI
             End If
             Dim items As New List(Of PageItem)
             Dim h = RenderBand(b, items)
-            If cols > 1 Then
+            If cols > 1 AndAlso CType(b, DetailBand).MultiColumn.Layout = ColumnLayout.DownThenAcross Then
+                ' down the first column to the foot of the page, then down the next
+                Dim spacing = CType(b, DetailBand).MultiColumn.ColumnSpacing
+                If Not downActive Then colTop = y : colY = y : colHeight = 0 : colIndex = 0 : downActive = True
+                If colY + h > Bottom AndAlso colY > colTop Then
+                    colIndex += 1
+                    colY = colTop
+                    If colIndex >= cols Then
+                        BreakPage()
+                        colTop = y : colY = y : colHeight = 0 : colIndex = 0 : downActive = True
+                    End If
+                End If
+                Place(items, colIndex * (colW + spacing), colY)
+                colY += h
+                colHeight = Math.Max(colHeight, colY - colTop)
+            ElseIf cols > 1 Then
                 Dim spacing = CType(b, DetailBand).MultiColumn.ColumnSpacing
                 If colIndex = 0 Then
                     If y + h > Bottom AndAlso y > contentTop Then BreakPage()
