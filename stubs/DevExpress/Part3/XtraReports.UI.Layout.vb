@@ -39,6 +39,7 @@ Namespace DevExpress.XtraReports.UI
         Private ReadOnly runKeys As New Dictionary(Of Band, Integer)
         Private ReadOnly entries As New Dictionary(Of Band, Integer)
         Private ReadOnly opened As New Dictionary(Of GroupHeaderBand, Integer)
+        Private pageHeaderItems As New List(Of PageItem)
         Private cancelled As New HashSet(Of XRControl)
         ' multi-column detail: current column, top and height of the current line of columns;
         ' down then across: whether columns are being filled and how far down the current one is
@@ -264,6 +265,9 @@ Namespace DevExpress.XtraReports.UI
             End If
             Dim rf = owner.Bands.OfType(Of ReportFooterBand).FirstOrDefault()
             PrintBand(rf, atBottom:=rf IsNot Nothing AndAlso rf.PrintAtBottom)
+            If owner Is R AndAlso rf IsNot Nothing AndAlso rf.Visible AndAlso pageHeader IsNot Nothing AndAlso pageHeader.PrintOn = PrintOnPages.NotWithReportFooter Then
+                page.Items.RemoveAll(Function(it) pageHeaderItems.Contains(it))
+            End If
             ' the report's own rows stay for the last page footer
             If owner IsNot R Then levels.Remove(lvl)
         End Sub
@@ -280,6 +284,7 @@ Namespace DevExpress.XtraReports.UI
 
         Private Sub NewPage()
             page = New Page With {.Width = pageW * k, .Height = pageH * k}
+            pageHeaderItems = New List(Of PageItem)
             pages.Add(page)
             For Each l In levels
                 l.PageFirst = -1 : l.PageLast = -1
@@ -288,7 +293,9 @@ Namespace DevExpress.XtraReports.UI
             y = mT
             If topMargin IsNot Nothing AndAlso topMargin.Controls.Count > 0 Then PlaceAt(topMargin, 0, 0)
             If pageHeader IsNot Nothing AndAlso Not (pageHeader.PrintOn = PrintOnPages.NotWithReportHeader AndAlso pages.Count = 1 AndAlso reportHeaderOnFirstPage) Then
+                Dim before = page.Items.Count
                 If pageHeader.Visible AndAlso pageHeader.OnBeforePrint() AndAlso pageHeader.Visible Then y += PlaceAt(pageHeader, 0, y)
+                pageHeaderItems = page.Items.Skip(before).ToList()
             End If
             For Each g In repeating.ToList()
                 y += PlaceAt(g, 0, y)
