@@ -34,14 +34,16 @@ Namespace DevExpress.XtraReports.UI
         Private rowKey As Integer
         Private nextRun As Integer
         Private breakPending As Boolean
-        Private inPageBand As Boolean
         Private reportHeaderOnFirstPage As Boolean
         Private ReadOnly repeating As New List(Of GroupHeaderBand)
         Private ReadOnly runKeys As New Dictionary(Of Band, Integer)
         Private ReadOnly entries As New Dictionary(Of Band, Integer)
+        Private ReadOnly opened As New Dictionary(Of GroupHeaderBand, Integer)
+        Private pageHeaderItems As New List(Of PageItem)
         Private cancelled As New HashSet(Of XRControl)
-        ' multi-column detail: current column, top and height of the current line of columns
-        Private colIndex As Integer, colTop, colHeight As Single
+        ' multi-column detail: current column, top and height of the current line of columns;
+        ' down then across: whether columns are being filled and how far down the current one is
+        Private colIndex As Integer, colTop, colHeight, colY As Single, downActive As Boolean
 
         Public Sub New(report As XtraReport)
             R = report
@@ -225,6 +227,16 @@ Namespace DevExpress.XtraReports.UI
                             last += 1
                         End While
                         lvl.GroupStart(g) = i : lvl.GroupEnd(g) = last
+                        ' a page break before a group footer starts each group after the first on a new page
+                        ' (GKObrJed3Report sets it when each group is to print separately)
+                        Dim count As Integer = 0
+                        opened.TryGetValue(g, count)
+                        opened(g) = count + 1
+                        Dim f = FooterOf(footers, g)
+                        If f IsNot Nothing AndAlso f.Visible AndAlso (f.PageBreak = PageBreak.BeforeBand OrElse (f.PageBreak = PageBreak.BeforeBandExceptFirstEntry AndAlso count > 0)) Then
+                            FlushColumns()
+                            If y > contentTop Then BreakPage()
+                        End If
                         runKeys(g) = nextRun : nextRun += 1
                         repeating.Remove(g)
                         PrintBand(g)
@@ -253,7 +265,11 @@ Namespace DevExpress.XtraReports.UI
             End If
             Dim rf = owner.Bands.OfType(Of ReportFooterBand).FirstOrDefault()
             PrintBand(rf, atBottom:=rf IsNot Nothing AndAlso rf.PrintAtBottom)
-            levels.Remove(lvl)
+            If owner Is R AndAlso rf IsNot Nothing AndAlso rf.Visible AndAlso pageHeader IsNot Nothing AndAlso pageHeader.PrintOn = PrintOnPages.NotWithReportFooter Then
+                page.Items.RemoveAll(Function(it) pageHeaderItems.Contains(it))
+            End If
+            ' the report's own rows stay for the last page footer
+            If owner IsNot R Then levels.Remove(lvl)
         End Sub
 
         Private Shared Function FooterOf(footers As List(Of GroupFooterBand), g As GroupHeaderBand) As GroupFooterBand
@@ -268,30 +284,29 @@ Namespace DevExpress.XtraReports.UI
 
         Private Sub NewPage()
             page = New Page With {.Width = pageW * k, .Height = pageH * k}
+            pageHeaderItems = New List(Of PageItem)
             pages.Add(page)
             For Each l In levels
                 l.PageFirst = -1 : l.PageLast = -1
             Next
             colIndex = 0
             y = mT
-            inPageBand = True
             If topMargin IsNot Nothing AndAlso topMargin.Controls.Count > 0 Then PlaceAt(topMargin, 0, 0)
             If pageHeader IsNot Nothing AndAlso Not (pageHeader.PrintOn = PrintOnPages.NotWithReportHeader AndAlso pages.Count = 1 AndAlso reportHeaderOnFirstPage) Then
+                Dim before = page.Items.Count
                 If pageHeader.Visible AndAlso pageHeader.OnBeforePrint() AndAlso pageHeader.Visible Then y += PlaceAt(pageHeader, 0, y)
+                pageHeaderItems = page.Items.Skip(before).ToList()
             End If
             For Each g In repeating.ToList()
                 y += PlaceAt(g, 0, y)
             Next
-            inPageBand = False
             contentTop = y
         End Sub
 
         Private Sub EndPage()
             FlushColumns()
-            inPageBand = True
             If pageFooter IsNot Nothing AndAlso pageFooter.Visible AndAlso pageFooter.OnBeforePrint() AndAlso pageFooter.Visible Then PlaceAt(pageFooter, 0, pageH - mB - pageFooter.HeightF)
             If bottomMargin IsNot Nothing AndAlso bottomMargin.Controls.Count > 0 Then PlaceAt(bottomMargin, 0, pageH - mB)
-            inPageBand = False
         End Sub
 
         Private Sub BreakPage()
@@ -300,8 +315,9 @@ Namespace DevExpress.XtraReports.UI
         End Sub
 
         Private Sub FlushColumns()
-            If colIndex > 0 Then y = colTop + colHeight
+            If colIndex > 0 OrElse downActive Then y = colTop + colHeight
             colIndex = 0
+            downActive = False
         End Sub
 
         ''' <summary>Columns of a multi-column detail band, and their width.</summary>
@@ -329,13 +345,28 @@ Namespace DevExpress.XtraReports.UI
             Dim colW As Single
             Dim cols = If(TypeOf b Is DetailBand, Columns(CType(b, DetailBand), colW), 1)
             If cols = 1 Then FlushColumns()
-            If (b.PageBreak = PageBreak.BeforeBand AndAlso y > contentTop) OrElse (b.PageBreak = PageBreak.BeforeBandExceptFirstEntry AndAlso count > 0) Then
+            If Not TypeOf b Is GroupFooterBand AndAlso ((b.PageBreak = PageBreak.BeforeBand AndAlso y > contentTop) OrElse (b.PageBreak = PageBreak.BeforeBandExceptFirstEntry AndAlso count > 0)) Then
                 FlushColumns()
                 BreakPage()
             End If
             Dim items As New List(Of PageItem)
             Dim h = RenderBand(b, items)
-            If cols > 1 Then
+            If cols > 1 AndAlso CType(b, DetailBand).MultiColumn.Layout = ColumnLayout.DownThenAcross Then
+                ' down the first column to the foot of the page, then down the next
+                Dim spacing = CType(b, DetailBand).MultiColumn.ColumnSpacing
+                If Not downActive Then colTop = y : colY = y : colHeight = 0 : colIndex = 0 : downActive = True
+                If colY + h > Bottom AndAlso colY > colTop Then
+                    colIndex += 1
+                    colY = colTop
+                    If colIndex >= cols Then
+                        BreakPage()
+                        colTop = y : colY = y : colHeight = 0 : colIndex = 0 : downActive = True
+                    End If
+                End If
+                Place(items, colIndex * (colW + spacing), colY)
+                colY += h
+                colHeight = Math.Max(colHeight, colY - colTop)
+            ElseIf cols > 1 Then
                 Dim spacing = CType(b, DetailBand).MultiColumn.ColumnSpacing
                 If colIndex = 0 Then
                     If y + h > Bottom AndAlso y > contentTop Then BreakPage()
@@ -654,7 +685,7 @@ Namespace DevExpress.XtraReports.UI
             If c.BorderDashStyle = BorderDashStyle.Dash Then dash = DashStyle.Dash
             Return New PageItem With {.Kind = ItemKind.Text, .Bounds = New RectangleF(r.X * k, r.Y * k, r.Width * k, r.Height * k), .Text = text, .Font = c.Font,
                 .ForeColor = c.ForeColor, .BackColor = c.BackColor, .Borders = c.Borders, .BorderColor = c.BorderColor, .BorderWidth = c.BorderWidth * 0.75!, .DashStyle = dash,
-                .Alignment = c.TextAlignment, .WordWrap = c.WordWrap, .PadLeft = pad.Left * pk, .PadRight = pad.Right * pk, .PadTop = pad.Top * pk, .PadBottom = pad.Bottom * pk}
+                .Alignment = c.TextAlignment, .WordWrap = c.WordWrap, .Angle = If(TypeOf c Is XRLabel, CType(c, XRLabel).Angle, 0), .PadLeft = pad.Left * pk, .PadRight = pad.Right * pk, .PadTop = pad.Top * pk, .PadBottom = pad.Bottom * pk}
         End Function
 
         ''' <summary>Renders a control at an offset (report units) into items; returns how much it grew, or -1 when it does not print.</summary>
@@ -746,7 +777,7 @@ Namespace DevExpress.XtraReports.UI
         Private Function AddText(c As XRControl, text As String, r As RectangleF, items As List(Of PageItem)) As Single
             Dim it = TextItem(c, text, r)
             Dim grow As Single = 0
-            If c.CanGrow AndAlso Not String.IsNullOrEmpty(text) Then
+            If c.CanGrow AndAlso Not String.IsNullOrEmpty(text) AndAlso it.Angle = 0 Then
                 Dim need = PageRenderer.MeasureHeight(text, it.Font, it.Bounds.Width - it.PadLeft - it.PadRight, c.WordWrap) + it.PadTop + it.PadBottom
                 If need > it.Bounds.Height + 0.5 Then
                     grow = (need - it.Bounds.Height) / k
