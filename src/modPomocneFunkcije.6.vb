@@ -1,669 +1,389 @@
 Imports System.IO
-Imports System.Text
-Imports System.Security.Cryptography
-Imports System.Configuration
-Imports System.Reflection
 Imports System.ServiceModel
+Imports Microsoft.Win32
 
 Partial Module modPomocneFunkcije
 
-#Region " Jezik "
+#Region " Licence "
 
-    Private mJezikTekstovi As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
-    Private mJezikUcitan As String = Nothing
-
-    ''' <summary>
-    ''' Tekst iz tablice jezika koju imenuje gLanguage. Pozicija je mjesto znaka "&amp;" (precica) u
-    ''' tekstu; -1 (ili True) znaci bez precice. Kljuc kojeg tablica nema vraca se kao tekst.
-    ''' </summary>
-    Friend Function LR(ByVal Kljuc As Object, Optional ByVal Pozicija As Object = -1) As String
-        Dim sKljuc As String = NullToPrazno(Kljuc).Trim
-        If mJezikUcitan Is Nothing OrElse Not String.Equals(mJezikUcitan, NazivJezika(), StringComparison.OrdinalIgnoreCase) Then
-            RefreshColJezici()
-        End If
-
-        Dim tekst As String = Nothing
-        SyncLock mJezikTekstovi
-            If Not mJezikTekstovi.TryGetValue(sKljuc, tekst) Then tekst = Nothing
-        End SyncLock
-        If tekst Is Nothing Then Return sKljuc
-
-        If Pozicija IsNot Nothing AndAlso Not TypeOf Pozicija Is String AndAlso IsNumeric(Pozicija) Then
-            Dim iPoz As Integer = CInt(Pozicija)
-            If iPoz >= 0 AndAlso iPoz <= tekst.Length Then tekst = tekst.Insert(iPoz, "&")
-        End If
-        Return tekst
+    ' Svaka opcija vrijedi samo ako je licenca firme (PostaviLicencu) sadrzi.
+    Friend Function ImaLicencuCyteRen() As Boolean
+        Return ImaLicencu("CyteRen")
     End Function
-
-    Private Function NazivJezika() As String
-        If String.IsNullOrEmpty(gLanguage) Then Return "Bosanski"
-        Return gLanguage
+    Friend Function ImaLicencuLomPoslova() As Boolean
+        Return ImaLicencu("LomPoslova")
     End Function
-
-    ''' <summary>
-    ''' Ucitava tablicu jezika koju imenuje gLanguage (Bosanski, Hrvatski, English, SrpskiSCG,
-    ''' SrpskiBiH, Turkce) iz My.Resources.
-    ''' </summary>
-    Friend Sub RefreshColJezici()
-        Dim jezik As String = NazivJezika()
-        Dim podaci As Byte() = Nothing
-        Try
-            podaci = TryCast(My.Resources.ResourceManager.GetObject(jezik, My.Resources.Culture), Byte())
-        Catch ex As Exception
-            podaci = Nothing
-        End Try
-        UcitajJezik(podaci)
-        mJezikUcitan = jezik
-    End Sub
-
-    ''' <summary>
-    ''' Puni tekstove iz tablice jezika (DataSet u XML-u: prva tablica, prva kolona kljuc, druga
-    ''' tekst). Prazna ili necitljiva tablica ne daje tekstove.
-    ''' </summary>
-    Friend Sub UcitajJezik(ByVal podaci As Byte())
-        Dim novi As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
-        If podaci IsNot Nothing AndAlso podaci.Length > 0 Then
-            Try
-                Dim ds As New DataSet
-                Using ms As New MemoryStream(podaci)
-                    ds.ReadXml(ms)
-                End Using
-                If ds.Tables.Count > 0 AndAlso ds.Tables(0).Columns.Count > 1 Then
-                    For Each row As DataRow In ds.Tables(0).Rows
-                        Dim k As String = NullToPrazno(row(0)).Trim
-                        If k <> "" Then novi(k) = NullToPrazno(row(1))
-                    Next
-                End If
-            Catch ex As Exception
-                novi.Clear()
-            End Try
-        End If
-        SyncLock mJezikTekstovi
-            mJezikTekstovi.Clear()
-            For Each kv As KeyValuePair(Of String, String) In novi
-                mJezikTekstovi(kv.Key) = kv.Value
-            Next
-        End SyncLock
-    End Sub
+    Friend Function ImaLicencuElektronskeFakture() As Boolean
+        Return ImaLicencu("ElektronskeFakture")
+    End Function
+    Friend Function ImaLicencuZENDELOR() As Boolean
+        Return ImaLicencu("ZENDELOR")
+    End Function
+    Friend Function ImaLicencuBraravik() As Boolean
+        Return ImaLicencu("Braravik")
+    End Function
+    Friend Function ImaLicencuPotrosackeKartice() As Boolean
+        Return ImaLicencu("PotrosackeKartice")
+    End Function
+    Friend Function ImaLicencuJaldaVan() As Boolean
+        Return ImaLicencu("JaldaVan")
+    End Function
+    Friend Function ImaLicencuSofaMM() As Boolean
+        Return ImaLicencu("SofaMM")
+    End Function
+    Friend Function ImaBeldeliaLicencu() As Boolean
+        Return ImaLicencu("Beldelia")
+    End Function
+    Friend Function ImaLicencuUpravitelja() As Boolean
+        Return ImaLicencu("Upravitelj")
+    End Function
+    Friend Function ImaLicencuSTATPrivate() As Boolean
+        Return ImaLicencu("STATPrivate")
+    End Function
+    Friend Function ImaLicencuPelriTec() As Boolean
+        Return ImaLicencu("PelriTec")
+    End Function
+    Friend Function ImaLicencuLoyaltyTabCO() As Boolean
+        Return ImaLicencu("LoyaltyTabCO")
+    End Function
+    Friend Function ImaLicencuCjenovnikaSamoAktivni() As Boolean
+        Return ImaLicencu("CjenovnikSamoAktivni")
+    End Function
+    Friend Function ImaLicencuCipeleSlobodno() As Boolean
+        Return ImaLicencu("CipeleSlobodno")
+    End Function
+    Friend Function ImaLicencuMABO() As Boolean
+        Return ImaLicencu("MABO")
+    End Function
+    Friend Function ImaLicencuSLobodnihUgovora() As Boolean
+        Return ImaLicencu("SlobodniUgovori")
+    End Function
+    Friend Function ImaLicencuQuararix() As Boolean
+        Return ImaLicencu("Quararix")
+    End Function
+    Friend Function ImaLicencuZaPumpe() As Boolean
+        Return ImaLicencu("Pumpe")
+    End Function
+    Friend Function ImaEnterpriseLicencu() As Boolean
+        Return ImaLicencu("Enterprise")
+    End Function
+    Friend Function ImaLicencuLorretia() As Boolean
+        Return ImaLicencu("Lorretia")
+    End Function
+    Friend Function ImaLicencuPRIBEZA() As Boolean
+        Return ImaLicencu("PRIBEZA")
+    End Function
+    Friend Function ImaLicencuFiskalizacija() As Boolean
+        Return ImaLicencu("Fiskalizacija")
+    End Function
+    Friend Function ImaLicencuEvsazaKartice() As Boolean
+        Return ImaLicencu("EvsazaKartice")
+    End Function
+    Friend Function ImaLicencuPeltaVik() As Boolean
+        Return ImaLicencu("PeltaVik")
+    End Function
 
 #End Region
 
-#Region " Poruke "
+#Region " Lokalni kes "
 
-    Private ReadOnly Property NaslovPoruke() As String
-        Get
-            If Not String.IsNullOrEmpty(gNaslovMainForme) Then Return gNaslovMainForme
-            Return Application.ProductName
-        End Get
-    End Property
-
-    Friend Sub WarningMessage(ByVal Poruka As String)
-        MessageBox.Show(NullToPrazno(Poruka), NaslovPoruke, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-    End Sub
-
-    Friend Sub ErrorMessage(ByVal Poruka As String)
-        MessageBox.Show(NullToPrazno(Poruka), NaslovPoruke, MessageBoxButtons.OK, MessageBoxIcon.Error)
-    End Sub
-
-    Friend Sub InfoMessage(ByVal Poruka As String)
-        MessageBox.Show(NullToPrazno(Poruka), NaslovPoruke, MessageBoxButtons.OK, MessageBoxIcon.Information)
-    End Sub
-
-    Friend Sub OKMessage(ByVal Poruka As Object)
-        MessageBox.Show(NullToPrazno(Poruka), NaslovPoruke, MessageBoxButtons.OK, MessageBoxIcon.Information)
-    End Sub
+    Private Function FajlKesa(ByVal Ime As String) As String
+        Return String.Format("{0}{1}\{2}.xml", gMyDocFolder, gFirmaGUID, Ime)
+    End Function
 
     ''' <summary>
-    ''' Pitanje Da/Ne. Odgovor ostaje u gYesNo: 1 = Da, 0 = Ne. Oprez: ikona upozorenja i "Ne" kao
-    ''' ponudjeni odgovor.
+    ''' Snima offline kes (RM, tblGKMaster, tblSSMaster) u folder firme.
     ''' </summary>
-    Friend Sub ShowYesNo(ByVal Poruka As String, Optional ByVal Pitanje As String = "", Optional ByVal Naslov As String = "", Optional ByVal Oprez As Boolean = False)
-        Dim tekst As String = NullToPrazno(Poruka)
-        If Not String.IsNullOrEmpty(Pitanje) Then tekst = tekst & vbCrLf & vbCrLf & Pitanje
-        If String.IsNullOrEmpty(Naslov) Then Naslov = NaslovPoruke
-        Dim odgovor As DialogResult = MessageBox.Show(tekst, Naslov, MessageBoxButtons.YesNo,
-                                                      If(Oprez, MessageBoxIcon.Warning, MessageBoxIcon.Question),
-                                                      If(Oprez, MessageBoxDefaultButton.Button2, MessageBoxDefaultButton.Button1))
-        gYesNo = If(odgovor = DialogResult.Yes, CShort(1), CShort(0))
-    End Sub
-
-    ''' <summary>
-    ''' Greska poziva servisa: Mjesto je metoda koja je zvala, Greska tekst iznimke.
-    ''' </summary>
-    Friend Sub GlobalServiceMessage(ByVal Mjesto As String, ByVal Greska As String)
-        SetHourGlass(False)
-        ErrorLog("GlobalServiceMessage", Mjesto, Greska)
-        ErrorMessage(String.Format("{0}{1}{1}{2}", Mjesto, vbCrLf, Greska))
-    End Sub
-
-    Friend Sub GlobalWebServiceMessage()
-        SetHourGlass(False)
-        ErrorMessage("Servis nije dostupan. Provjerite vezu sa serverom.")
-    End Sub
-
-    Friend Sub OpcijaNijeDostupnaUOffLine()
-        WarningMessage("Opcija nije dostupna u OffLine nacinu rada.")
-    End Sub
-
-    Friend Sub SetHourGlass(Optional ByVal Ukljuci As Boolean = True)
-        Cursor.Current = If(Ukljuci, Cursors.WaitCursor, Cursors.Default)
-    End Sub
-
-    ''' <summary>
-    ''' Pokazuje tekst u uredjivacu teksta (privremeni .txt fajl).
-    ''' </summary>
-    Friend Sub MyNotePad(ByVal Tekst As String)
-        Dim fajl As String = Path.Combine(Path.GetTempPath, "LineWin_" & nNow() & ".txt")
+    Friend Sub XML_Sync(ByVal Ime As String)
+        Folder_Structure()
         Try
-            File.WriteAllText(fajl, NullToPrazno(Tekst), Encoding.UTF8)
-            Process.Start(fajl)
+            Select Case Ime
+                Case "RM"
+                    classRMOffLine.cachoRM.WriteXml(FajlKesa(Ime), XmlWriteMode.WriteSchema)
+                Case "tblGKMaster"
+                    classGKDnevni.cachoGKMaster.WriteXml(FajlKesa(Ime), XmlWriteMode.WriteSchema)
+                Case "tblSSMaster"
+                    classSSDnevni.cachoSSMaster.WriteXml(FajlKesa(Ime), XmlWriteMode.WriteSchema)
+            End Select
         Catch ex As Exception
-            InfoMessage(Tekst)
+            ErrorLog("XML_Sync", Ime, ex.ToString)
         End Try
     End Sub
 
     ''' <summary>
-    ''' Upisuje gresku u dnevnik gresaka (ErrorLog.txt u gMyDocFolder).
+    ''' Cita snimljeni offline kes; Nothing ako ga nema.
     ''' </summary>
-    Friend Sub ErrorLog(ByVal Izvor As String, ByVal Metoda As String, ByVal Greska As String)
-        Try
-            Directory.CreateDirectory(gMyDocFolder)
-            File.AppendAllText(gMyDocFolder & "ErrorLog.txt", String.Format("{0:yyyy-MM-dd HH:mm:ss}{1}{2}{1}{3}{1}{4}{5}", Now, vbTab, Izvor, Metoda, Greska, vbCrLf))
-        Catch ex As Exception
-        End Try
-    End Sub
-
-    Friend Sub LogEvent(ByVal Dogadjaj As Object)
-        ErrorLog("LogEvent", NullToPrazno(gFirmaGUID), NullToPrazno(Dogadjaj))
-    End Sub
-
-#End Region
-
-#Region " Null i pretvaranja "
-
-    Friend Function NullToPrazno(ByVal Vrijednost As Object) As String
-        If Vrijednost Is Nothing OrElse IsDBNull(Vrijednost) Then Return String.Empty
-        Return Vrijednost.ToString
-    End Function
-
-    Friend Function NullToNula(ByVal Vrijednost As Object) As Decimal
-        If Vrijednost Is Nothing OrElse IsDBNull(Vrijednost) Then Return 0D
-        If TypeOf Vrijednost Is String Then Return StrToDec(Vrijednost)
-        Return CDec(Vrijednost)
-    End Function
-
-    Friend Function NullToNesto(ByVal Vrijednost As Object, ByVal Zamjena As String) As String
-        If Vrijednost Is Nothing OrElse IsDBNull(Vrijednost) OrElse Vrijednost.ToString = "" Then Return Zamjena
-        Return Vrijednost.ToString
-    End Function
-
-    Friend Function NullToJedan(ByVal Vrijednost As Object) As Short
-        If Vrijednost Is Nothing OrElse IsDBNull(Vrijednost) Then Return 1S
-        Return CShort(Vrijednost)
-    End Function
-
-    Friend Function NullToInt16(ByVal Vrijednost As Object) As Short
-        If Vrijednost Is Nothing OrElse IsDBNull(Vrijednost) OrElse Vrijednost.ToString.Trim = "" Then Return 0S
-        Return CShort(Vrijednost)
-    End Function
-
-    Friend Function NullToInt32(ByVal Vrijednost As Object) As Integer
-        If Vrijednost Is Nothing OrElse IsDBNull(Vrijednost) OrElse Vrijednost.ToString.Trim = "" Then Return 0
-        Return CInt(Vrijednost)
-    End Function
-
-    Friend Function NullToInt64(ByVal Vrijednost As Object) As Long
-        If Vrijednost Is Nothing OrElse IsDBNull(Vrijednost) OrElse Vrijednost.ToString.Trim = "" Then Return 0L
-        Return CLng(Vrijednost)
-    End Function
-
-    Friend Function NullToGuid(ByVal Vrijednost As Object) As Guid
-        If Vrijednost Is Nothing OrElse IsDBNull(Vrijednost) Then Return Guid.Empty
-        If TypeOf Vrijednost Is Guid Then Return CType(Vrijednost, Guid)
-        Dim g As Guid
-        If Guid.TryParse(Vrijednost.ToString, g) Then Return g
-        Return Guid.Empty
-    End Function
-
-    ''' <summary>
-    ''' Datum ili Nothing (prazno polje datuma) kad ga nema.
-    ''' </summary>
-    Friend Function NullToDatumPrazan(ByVal Vrijednost As Object) As Object
-        If Vrijednost Is Nothing OrElse IsDBNull(Vrijednost) OrElse Vrijednost.ToString.Trim = "" Then Return Nothing
-        Dim d As Date = CDate(Vrijednost)
-        If d = Date.MinValue Then Return Nothing
-        Return d
-    End Function
-
-    Friend Function MinDatumToNothing(ByVal Datum As Object) As Object
-        Return NullToDatumPrazan(Datum)
-    End Function
-
-    Friend Function PraznoToNula(ByVal Tekst As String) As Decimal
-        If String.IsNullOrWhiteSpace(Tekst) Then Return 0D
-        Return StrToDec(Tekst)
-    End Function
-
-    ''' <summary>
-    ''' Broj iz teksta; prihvata i decimalni zarez i tacku. Prazan ili neispravan tekst daje 0.
-    ''' </summary>
-    Friend Function StrToDec(ByVal Tekst As Object) As Decimal
-        Dim s As String = NullToPrazno(Tekst).Trim.Replace(" ", "")
-        If s = "" Then Return 0D
-        Dim zarez As Integer = s.LastIndexOf(","c)
-        Dim tacka As Integer = s.LastIndexOf("."c)
-        If zarez >= 0 AndAlso tacka >= 0 Then
-            If zarez > tacka Then s = s.Replace(".", "").Replace(",", ".") Else s = s.Replace(",", "")
-        ElseIf zarez >= 0 Then
-            s = s.Replace(",", ".")
-        End If
-        Dim rez As Decimal
-        If Decimal.TryParse(s, Globalization.NumberStyles.Any, Globalization.CultureInfo.InvariantCulture, rez) Then Return rez
-        Return 0D
-    End Function
-
-    Friend Function DecToStr(ByVal Broj As Decimal) As String
-        Return Broj.ToString(Globalization.CultureInfo.InvariantCulture)
-    End Function
-
-    ''' <summary>
-    ''' Datum kao tekst yyyy-MM-dd; prazan datum daje prazan tekst.
-    ''' </summary>
-    Friend Function DatToStr(ByVal Datum As Object) As String
-        If Datum Is Nothing OrElse IsDBNull(Datum) OrElse Datum.ToString.Trim = "" Then Return String.Empty
-        Dim d As Date = CDate(Datum)
-        If d = Date.MinValue Then Return String.Empty
-        Return d.ToString("yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture)
-    End Function
-
-    Friend Function BooleanUBit(ByVal Vrijednost As Boolean) As String
-        Return If(Vrijednost, "1", "0")
-    End Function
-
-    Friend Function BitUBoolean(ByVal Vrijednost As Object) As Boolean
-        If Vrijednost Is Nothing OrElse IsDBNull(Vrijednost) Then Return False
-        If TypeOf Vrijednost Is Boolean Then Return CBool(Vrijednost)
-        Dim s As String = Vrijednost.ToString.Trim
-        If s = "" Then Return False
-        If IsNumeric(s) Then Return CDec(s) <> 0
-        Return CBool(s)
-    End Function
-
-#End Region
-
-#Region " Formatiranje "
-
-    ''' <summary>
-    ''' Broj zaokruzen na zadani broj decimala (poslovno zaokruzivanje, .5 od nule).
-    ''' </summary>
-    Friend Function FMDec(ByVal Broj As Object, Optional ByVal Decimala As Integer = 2) As Decimal
-        If Decimala < 0 Then Decimala = 0
-        If Decimala > 28 Then Decimala = 28
-        Return Math.Round(NullToNula(Broj), Decimala, MidpointRounding.AwayFromZero)
-    End Function
-
-    ''' <summary>
-    ''' Datum sveden na oblik: ShortDate/LongDate samo datum, GeneralDate datum i vrijeme do
-    ''' sekunde, ShortTime do minute, LongTime do sekunde.
-    ''' </summary>
-    Friend Function FMDT(ByVal Datum As Object, Optional ByVal Oblik As DateFormat = DateFormat.GeneralDate) As Date
-        If Datum Is Nothing OrElse IsDBNull(Datum) Then Return Date.MinValue
-        Dim d As Date = CDate(Datum)
-        Select Case Oblik
-            Case DateFormat.ShortDate, DateFormat.LongDate
-                Return d.Date
-            Case DateFormat.ShortTime
-                Return New Date(d.Year, d.Month, d.Day, d.Hour, d.Minute, 0, d.Kind)
-            Case Else
-                Return New Date(d.Year, d.Month, d.Day, d.Hour, d.Minute, d.Second, d.Kind)
-        End Select
-    End Function
-
-    ''' <summary>
-    ''' Oznaka trenutka za imena fajlova (yyyyMMddHHmmssfff).
-    ''' </summary>
-    Friend Function nNow() As String
-        Return Now.ToString("yyyyMMddHHmmssfff", Globalization.CultureInfo.InvariantCulture)
-    End Function
-
-    ''' <summary>
-    ''' Znakovi razdvojeni razmakom, za obrasce s kockicama (PIB, sifra djelatnosti, ...).
-    ''' </summary>
-    Friend Function Kockice(ByVal Tekst As Object) As String
-        Dim s As String = NullToPrazno(Tekst).Trim
-        Return String.Join(" ", s.ToCharArray.Select(Function(c) c.ToString))
-    End Function
-
-    Friend Function SCase(ByVal Tekst As String) As String
-        Dim s As String = NullToPrazno(Tekst).Trim
-        If s = "" Then Return s
-        Return s.Substring(0, 1).ToUpper & s.Substring(1).ToLower
-    End Function
-
-#End Region
-
-#Region " Adrese servisa "
-
-    Friend Const CLOUD_BASE_ADDRESS_KEY As String = "CloudBaseAddress"
-    Friend Const CLOUD_BASE_ADDRESS_DEFAULT As String = "http://127.0.0.1:8733/"
-
-    ''' <summary>
-    ''' Osnovna adresa servera (appSettings CloudBaseAddress), uvijek sa "/" na kraju.
-    ''' </summary>
-    Friend Function CloudBaseAddress() As String
-        Dim adresa As String = Nothing
-        Try
-            adresa = ConfigurationManager.AppSettings(CLOUD_BASE_ADDRESS_KEY)
-        Catch ex As Exception
-            adresa = Nothing
-        End Try
-        If String.IsNullOrWhiteSpace(adresa) Then adresa = CLOUD_BASE_ADDRESS_DEFAULT
-        adresa = adresa.Trim
-        If Not adresa.EndsWith("/") Then adresa &= "/"
-        Return adresa
-    End Function
-
-    ''' <summary>
-    ''' Adresa poslovnog servisa: osnovna adresa + bl/Servis.svc.
-    ''' </summary>
-    Friend Function Get_BL_Service_URI(ByVal Servis As String) As String
-        Return String.Format("{0}bl/{1}.svc", CloudBaseAddress(), Servis)
-    End Function
-
-    ''' <summary>
-    ''' Adresa servisa za upravljanje (korisnici, licence): osnovna adresa + ba/Servis.svc.
-    ''' </summary>
-    Friend Function GetManagementURI(ByVal Servis As String) As String
-        Return String.Format("{0}ba/{1}.svc", CloudBaseAddress(), Servis)
-    End Function
-
-    Friend Function GetManagementURI_LOCAL(ByVal Servis As String) As String
-        Return String.Format("{0}ba2/{1}.svc", CloudBaseAddress(), Servis)
-    End Function
-
-#End Region
-
-#Region " Folderi i vrijeme "
-
-    ''' <summary>
-    ''' Vrijeme servera (CloudCommon); bez veze lokalno vrijeme.
-    ''' </summary>
-    Friend Function GetSQLDate() As Date
-        Try
-            Dim ws As New CloudCommon.CloudCommonClient
-            ws.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
-            ws.ClientCredentials.UserName.Password = gAutoLoginPassword
-            ws.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudCommon"))
-            Dim sMessage As String = String.Empty
-            Dim d As Date = ws.GetSQLDate(sMessage)
-            ws.Close()
-            If sMessage <> "" Then Return Now
-            Return d
-        Catch ex As Exception
-            Return Now
-        End Try
-    End Function
-
-#End Region
-
-#Region " Kriptovanje "
-
-    Private Function KljucKriptovanja(ByVal Kljuc As String, ByVal Duzina As Integer) As Byte()
-        If String.IsNullOrEmpty(Kljuc) Then Kljuc = gRegName
-        Using sha As SHA256 = SHA256.Create()
-            Dim h As Byte() = sha.ComputeHash(Encoding.UTF8.GetBytes(Kljuc))
-            Dim b(Duzina - 1) As Byte
-            Array.Copy(h, b, Duzina)
-            Return b
-        End Using
-    End Function
-
-    ''' <summary>
-    ''' AES (kljuc i IV iz SHA-256 kljuca), rezultat u Base64. Bez kljuca koristi gRegName.
-    ''' </summary>
-    Friend Function EncryptString(ByVal Tekst As String) As String
-        Return EncryptString(Tekst, "")
-    End Function
-
-    Friend Function EncryptString(ByVal Tekst As String, ByVal Kljuc As String) As String
-        Using aes As Aes = Aes.Create()
-            aes.Key = KljucKriptovanja(Kljuc, 32)
-            aes.IV = KljucKriptovanja(StrReverse(NullToPrazno(If(String.IsNullOrEmpty(Kljuc), gRegName, Kljuc))), 16)
-            Using enc As ICryptoTransform = aes.CreateEncryptor()
-                Dim ulaz As Byte() = Encoding.UTF8.GetBytes(NullToPrazno(Tekst))
-                Return Convert.ToBase64String(enc.TransformFinalBlock(ulaz, 0, ulaz.Length))
-            End Using
-        End Using
-    End Function
-
-    Friend Function DecryptString(ByVal Tekst As Object) As String
-        Return DecryptString(Tekst, "")
-    End Function
-
-    Friend Function DecryptString(ByVal Tekst As Object, ByVal Kljuc As String) As String
-        Dim s As String = NullToPrazno(Tekst)
-        If s = "" Then Return String.Empty
-        Using aes As Aes = Aes.Create()
-            aes.Key = KljucKriptovanja(Kljuc, 32)
-            aes.IV = KljucKriptovanja(StrReverse(NullToPrazno(If(String.IsNullOrEmpty(Kljuc), gRegName, Kljuc))), 16)
-            Using dec As ICryptoTransform = aes.CreateDecryptor()
-                Dim ulaz As Byte() = Convert.FromBase64String(s)
-                Return Encoding.UTF8.GetString(dec.TransformFinalBlock(ulaz, 0, ulaz.Length))
-            End Using
-        End Using
-    End Function
-
-#End Region
-
-#Region " Tablice "
-
-    Private mNewInt As Integer = 0
-
-    ''' <summary>
-    ''' Novi privremeni (negativni) ID za slogove koji jos nisu snimljeni.
-    ''' </summary>
-    Friend Function NewInt() As Integer
-        Return Threading.Interlocked.Decrement(mNewInt)
-    End Function
-
-    ''' <summary>
-    ''' Sljedeci ID za tablicu: za jedan veci od najveceg u prvoj koloni (1 za praznu tablicu).
-    ''' </summary>
-    Friend Function NewIntExt(ByVal Tablica As DataTable) As Integer
-        Dim maks As Integer = 0
-        If Tablica IsNot Nothing AndAlso Tablica.Columns.Count > 0 Then
-            For Each r As DataRow In Tablica.Rows
-                If r.RowState = DataRowState.Deleted Then Continue For
-                Dim v As Object = r(0)
-                If Not IsDBNull(v) AndAlso IsNumeric(v) AndAlso CInt(v) > maks Then maks = CInt(v)
-            Next
-        End If
-        Return maks + 1
-    End Function
-
-    ''' <summary>
-    ''' Jedan slog kao tablica (kopija strukture i sloga) za slanje servisu.
-    ''' </summary>
-    Friend Function Drow_DT(ByVal Slog As DataRow, Optional ByVal SaPromjenama As Boolean = False) As DataTable
-        Dim dt As DataTable = Slog.Table.Clone
-        dt.ImportRow(Slog)
-        If Not SaPromjenama Then dt.AcceptChanges()
-        Return dt
-    End Function
-
-    Friend Function Drow_DS(ByVal Slog As DataRow, Optional ByVal SaPromjenama As Boolean = False) As DataSet
+    Friend Function XML_Cache(ByVal Ime As String) As DataSet
+        Dim fajl As String = FajlKesa(Ime)
+        If Not File.Exists(fajl) Then Return Nothing
         Dim ds As New DataSet
-        ds.Tables.Add(Drow_DT(Slog, SaPromjenama))
+        ds.ReadXml(fajl, XmlReadMode.ReadSchema)
         Return ds
     End Function
 
-    ''' <summary>
-    ''' Rezultat LINQ upita (DataRow-ovi ili objekti) u DataTable.
-    ''' </summary>
-    Friend Function query_to_DataTable(ByVal Upit As IEnumerable) As DataTable
-        Dim dt As New DataTable
-        If Upit Is Nothing Then Return dt
-        Dim svojstva As PropertyInfo() = Nothing
-        For Each stavka As Object In Upit
-            If TypeOf stavka Is DataRow Then
-                Dim r As DataRow = CType(stavka, DataRow)
-                If dt.Columns.Count = 0 Then dt = r.Table.Clone
-                dt.ImportRow(r)
-            Else
-                If svojstva Is Nothing Then
-                    svojstva = stavka.GetType.GetProperties
-                    For Each p As PropertyInfo In svojstva
-                        Dim tip As Type = p.PropertyType
-                        If tip.IsGenericType AndAlso tip.GetGenericTypeDefinition Is GetType(Nullable(Of )) Then tip = Nullable.GetUnderlyingType(tip)
-                        dt.Columns.Add(p.Name, tip)
-                    Next
-                End If
-                Dim nr As DataRow = dt.NewRow
-                For Each p As PropertyInfo In svojstva
-                    Dim v As Object = p.GetValue(stavka, Nothing)
-                    nr(p.Name) = If(v Is Nothing, DBNull.Value, v)
-                Next
-                dt.Rows.Add(nr)
-            End If
-        Next
-        Return dt
-    End Function
-
-    ''' <summary>
-    ''' Kontrolni opis kesirane tablice za servis: prefiks, broj slogova i zbir kljuceva.
-    ''' </summary>
-    Friend Function Del_CheckSum_Create(ByVal Tablica As DataTable, ByVal KljucnaKolona As String, ByVal Prefiks As String) As String
-        If Tablica Is Nothing OrElse Not Tablica.Columns.Contains(KljucnaKolona) Then Return String.Empty
-        Dim broj As Integer = 0
-        Dim zbir As Long = 0
-        For Each r As DataRow In Tablica.Rows
-            If r.RowState = DataRowState.Deleted Then Continue For
-            broj += 1
-            Dim v As Object = r(KljucnaKolona)
-            If IsDBNull(v) Then Continue For
-            If IsNumeric(v) Then
-                zbir += CLng(v)
-            Else
-                For Each c As Char In v.ToString
-                    zbir += AscW(c)
-                Next
-            End If
-        Next
-        Return String.Format("{0}{1}|{2}", Prefiks, broj, zbir)
-    End Function
-
-    ''' <summary>
-    ''' Snima tablicu kao XML (sa shemom) na mjesto koje korisnik izabere.
-    ''' </summary>
-    Friend Sub Export_DT_XML(ByVal Tablica As DataTable, Optional ByVal DefaultFileNameWithoutExtension As String = "Export")
-        Using sfd As New SaveFileDialog
-            sfd.FileName = DefaultFileNameWithoutExtension & ".xml"
-            sfd.Filter = "XML (*.xml)|*.xml"
-            If sfd.ShowDialog = DialogResult.OK Then
-                If String.IsNullOrEmpty(Tablica.TableName) Then Tablica.TableName = DefaultFileNameWithoutExtension
-                Tablica.WriteXml(sfd.FileName, XmlWriteMode.WriteSchema)
-            End If
-        End Using
+    Friend Sub Cache_Delete(ByVal Ime As String, ByVal Obrisi As Boolean)
+        If Not Obrisi Then Exit Sub
+        Try
+            If File.Exists(FajlKesa(Ime)) Then File.Delete(FajlKesa(Ime))
+        Catch ex As Exception
+            ErrorLog("Cache_Delete", Ime, ex.ToString)
+        End Try
     End Sub
 
-    Friend Function JSON_F(ByVal Vrijednost As Object, ByVal Tip As String) As String
-        If Vrijednost Is Nothing OrElse IsDBNull(Vrijednost) Then Return String.Empty
-        Select Case Tip
-            Case "System.DateTime"
-                Return CDate(Vrijednost).ToString("yyyy-MM-ddTHH:mm:ss", Globalization.CultureInfo.InvariantCulture)
-            Case "System.Decimal", "System.Double", "System.Single"
-                Return CDec(Vrijednost).ToString(Globalization.CultureInfo.InvariantCulture)
-            Case Else
-                Return Vrijednost.ToString.Replace("\", "\\").Replace(Chr(34), "\" & Chr(34)).Replace(vbCr, "\r").Replace(vbLf, "\n").Replace(vbTab, "\t")
+    ''' <summary>
+    ''' Ucitava sifrarnike (tblKonta, tblTarife, ...) koji jos nisu u kesu.
+    ''' </summary>
+    Friend Sub Check_Available(ByVal Tablice As String)
+        For Each t As String In NullToPrazno(Tablice).Split(","c)
+            Select Case t.Trim
+                Case "tblKonta"
+                    If Not classKonta.cacheKonta_Constructed Then classKonta.QueueKonta(0)
+                Case "tblTarife"
+                    If Not classTarife.cacheTarife_Constructed Then classTarife.QueueTarife(0)
+                Case "tblObrJed"
+                    If Not classObrJed.cacheObrJed_Constructed Then classObrJed.QueueObrJed(0)
+                Case "tblVrsteNaloga"
+                    If Not classVrsteNaloga.cacheVrsteNaloga_Constructed Then classVrsteNaloga.QueueVrsteNaloga(0)
+                Case "tblDrzave"
+                    If Not classDrzaveKantoniOpcine.cacheDrzave_Constructed Then classDrzaveKantoniOpcine.QueueDrzave(0)
+                Case "tblKantoni"
+                    If Not classDrzaveKantoniOpcine.cacheKantoni_Constructed Then classDrzaveKantoniOpcine.QueueKantoni(0)
+                Case "tblGradovi"
+                    If Not classDrzaveKantoniOpcine.cacheGradovi_Constructed Then classDrzaveKantoniOpcine.QueueGradovi(0)
+                Case "tblSkladCijene"
+                    If Not classCjenovnik.cacheSkladCijene_Constructed Then classCjenovnik.QueueSkladCijene_Stream(0)
+                Case "tblArtikli"
+                    If Not classArtikal.cacheArtikli_Constructed Then classArtikal.QueueArtikli(0)
+                Case "tblOpisi"
+                    If Not classOpisiKnjizenja.cacheOpisi_Constructed Then classOpisiKnjizenja.QueueOpisi(0)
+            End Select
+        Next
+    End Sub
+
+    Friend Sub OnRequestSifrarnici(ByVal Tablica As String)
+        Select Case Tablica
+            Case "tblNomGrupe"
+                If Not classNomGrupe.cacheNOMGrupe_Constructed Then classNomGrupe.QueueNomGrupe(0)
+            Case "tblStalnaSredstva"
+                If Not classSSSifrarnik.cacheStalna_Constructed Then classSSSifrarnik.QueueStalna(0)
+            Case "tblTroskovi"
+                If Not classTroskovi.cacheTroskovi_Constructed Then classTroskovi.QueueTroskovi(0)
+            Case "tblSitni"
+                If Not classSitni.cacheSitni_Constructed Then classSitni.QueueSitni(0)
         End Select
+    End Sub
+
+    ''' <summary>
+    ''' Konekcija na lokalnu SQL bazu POS kase (BASEPREFIX + firma) na POSKasa_SQLServer.
+    ''' </summary>
+    Friend Function GetDBLokalniPOS() As String
+        Dim b As New SqlClient.SqlConnectionStringBuilder
+        b.DataSource = POSKasa_SQLServer
+        b.InitialCatalog = BASEPREFIX & gFirmaGUID
+        If String.IsNullOrEmpty(POSKasa_SQLUID) Then
+            b.IntegratedSecurity = True
+        Else
+            b.UserID = POSKasa_SQLUID
+            b.Password = POSKasa_SQLLozinka
+        End If
+        Return b.ConnectionString
     End Function
 
 #End Region
 
-#Region " Ciscenje teksta "
+#Region " Postavke firme "
 
     ''' <summary>
-    ''' Znakovi koji ne smiju biti u sifri koja ide u adresu (URL).
+    ''' Nacin 0 snima postavku Naziv iz FirmaSettings na server, Nacin 1 je brise.
     ''' </summary>
-    Friend ReadOnly DisallowedUrlChars As Char() = {"/"c, "\"c, "?"c, "#"c, "%"c, "&"c, ":"c, "*"c, "<"c, ">"c, """"c, "|"c, "+"c, " "c}
+    Friend Sub SnimiPromjeneFirmaSettings(ByVal Nacin As Short, ByVal Naziv As String)
+        Try
+            Dim ws = SifrarniciClient()
+            If Nacin = 1 Then
+                ws.RemoveFirmaSettings(gFirmaGUID, Naziv)
+                FirmaSettings.Remove(Naziv)
+            ElseIf FirmaSettings.Contains(Naziv) Then
+                Dim fs As classFirmaSettings = FirmaSettings(Naziv)
+                ws.SaveFirmaSettings(gFirmaGUID, fs.uBazi = 0, Naziv, fs.Value1, fs.Value2)
+                fs.uBazi = 1
+            End If
+            ws.Close()
+        Catch ex As Exception
+            GlobalServiceMessage("SnimiPromjeneFirmaSettings", ex.ToString)
+        End Try
+    End Sub
+
+#End Region
+
+#Region " Dijalozi "
 
     ''' <summary>
-    ''' Vrijednost prenesena iz druge forme: bez razmaka na krajevima i bez znakova novog reda.
+    ''' Dijalog za unos teksta; upisani tekst ostaje u gInputFormOdogovor (prazan kod odustajanja).
     ''' </summary>
-    Friend Function OcistiPrenos(ByVal Tekst As String) As String
-        Return NullToPrazno(Tekst).Replace(vbCr, "").Replace(vbLf, "").Replace(vbTab, "").Trim
-    End Function
+    Friend Sub ShowInputForm(ByVal Pitanje As String, ByVal Zasticeno As Boolean, ByVal Naslov As String)
+        gInputFormOdogovor = String.Empty
+        Using f As New InputForma
+            f.sPitanje = Pitanje
+            f.zasticenOdgovor = Zasticeno
+            f.sNaslov = Naslov
+            f.ShowDialog()
+        End Using
+    End Sub
 
-    Friend Function OcistiGuid(ByVal Tekst As String) As String
-        Return NullToPrazno(Tekst).Replace("-", "").Replace("{", "").Replace("}", "")
-    End Function
+    ''' <summary>
+    ''' Upozorenje kad datum dokumenta nije u godini u kojoj korisnik radi.
+    ''' </summary>
+    Friend Sub ProvjeriTekucuGodinu(ByVal Datum As Object)
+        If Datum Is Nothing OrElse IsDBNull(Datum) OrElse Not IsDate(Datum) Then Exit Sub
+        Dim godina As Integer = GetUser.UserGodina
+        If godina = 0 Then godina = Now.Year
+        If CDate(Datum).Year <> godina Then
+            WarningMessage(String.Format("Datum {0} nije u godini {1}!", FormatDateTime(CDate(Datum), DateFormat.ShortDate), godina))
+        End If
+    End Sub
 
-    Friend Function OcistiKodKartice(ByVal Tekst As Object) As String
-        Return NullToPrazno(Tekst).Replace("%", "").Replace(";", "").Replace("?", "").Replace("_", "").Trim
-    End Function
+    Friend Sub SetHotelWarining()
+        WarningMessage("Hotelski objekat nije izabran. Izaberite objekat u postavkama hotela.")
+    End Sub
 
-    Friend Function OcistiZaCSVFajl(ByVal Vrijednost As Object) As String
-        Return NullToPrazno(Vrijednost).Replace(";", ",").Replace(vbCr, " ").Replace(vbLf, " ").Replace(Chr(34), "'")
-    End Function
+    ''' <summary>
+    ''' Postavke hotelskog objekta (gHotel_*) sa servera.
+    ''' </summary>
+    Friend Sub GetHotelDefaults(ByVal ObjekatID As String)
+        Try
+            Dim ws As New CloudHotel.CloudHotelClient
+            ws.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+            ws.ClientCredentials.UserName.Password = gAutoLoginPassword
+            ws.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudHotel"))
+            Dim ds As DataSet = ws.GetHotelDefaults(gFirmaGUID, ObjekatID)
+            ws.Close()
+            If ds Is Nothing OrElse ds.Tables.Count = 0 OrElse ds.Tables(0).Rows.Count = 0 Then Exit Sub
+            SetHotelDefaults(ds.Tables(0).Rows(0))
+        Catch ex As Exception
+            GlobalServiceMessage("GetHotelDefaults", ex.ToString)
+        End Try
+    End Sub
 
-    Friend Function OcistiHTMLTagove(ByVal Tekst As Object) As String
-        Dim s As String = NullToPrazno(Tekst)
-        s = Text.RegularExpressions.Regex.Replace(s, "<br\s*/?>|</p>", vbCrLf, Text.RegularExpressions.RegexOptions.IgnoreCase)
-        s = Text.RegularExpressions.Regex.Replace(s, "<[^>]*>", "")
-        Return Net.WebUtility.HtmlDecode(s)
+    ''' <summary>
+    ''' Objekat kao tekuci hotelski objekat (ID ili slog postavki objekta).
+    ''' </summary>
+    Friend Sub SetHotelDefaults(ByVal Objekat As Object)
+        If TypeOf Objekat Is DataRow Then
+            Dim r As DataRow = CType(Objekat, DataRow)
+            For Each c As DataColumn In r.Table.Columns
+                Dim v As String = NullToPrazno(r(c))
+                Select Case c.ColumnName.ToUpper
+                    Case "OBJEKATID", "OB_ID" : gHotel_ObjekatID = v
+                    Case "OB_NAZIV", "OBJEKATNAZIV" : gHotel_ObjekatNaziv = v
+                    Case "SKLADISTEID" : gHotel_SkladisteID = v
+                    Case "SKLADISTEMINIID" : gHotel_SkladisteMiniID = v
+                    Case "START" : gHotel_Start = v
+                    Case "END" : gHotel_End = v
+                End Select
+            Next
+        Else
+            gHotel_ObjekatID = NullToPrazno(Objekat)
+        End If
+    End Sub
+
+    Friend Sub GetServisiVozilaDefaults()
+        Try
+            Using rk As RegistryKey = Registry.CurrentUser.OpenSubKey(gRegistryName)
+                If rk IsNot Nothing AndAlso rk.GetValue("ServisiVozilaObjekatID") IsNot Nothing Then
+                    gServisiVozilaObjekatID = CInt(rk.GetValue("ServisiVozilaObjekatID"))
+                End If
+            End Using
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Friend Sub SetServisiVozilaDefaults(ByVal ObjekatID As Integer)
+        gServisiVozilaObjekatID = ObjekatID
+        Try
+            Using rk As RegistryKey = Registry.CurrentUser.CreateSubKey(gRegistryName)
+                rk.SetValue("ServisiVozilaObjekatID", ObjekatID)
+            End Using
+        Catch ex As Exception
+        End Try
+    End Sub
+
+#End Region
+
+#Region " Dokumenti "
+
+    ''' <summary>
+    ''' Nacini isporuke po indeksu (RMZ_ISPORUKA_NACIN).
+    ''' </summary>
+    Friend Function Get_nizIsporukeNacin() As String()
+        Return New String() {"0.Nije odredjeno", "1.Kupac preuzima", "2.Dostava prodavca", "3.Prevoznik", "4.Posta"}
     End Function
 
     ''' <summary>
-    ''' Nasa slova u latinicna bez kvacica (fiskalni uredjaji i citaci ih ne znaju).
+    ''' Potpis firme na kraju e-mail poruke.
     ''' </summary>
-    Friend Function XYFisk(ByVal Tekst As Object, Optional ByVal VelikaSlova As Boolean = False) As String
-        Dim s As String = NullToPrazno(Tekst)
-        Dim iz As String() = {"č", "ć", "ž", "š", "đ", "Č", "Ć", "Ž", "Š", "Đ"}
-        Dim u As String() = {"c", "c", "z", "s", "dj", "C", "C", "Z", "S", "Dj"}
-        For i As Integer = 0 To iz.Length - 1
-            s = s.Replace(iz(i), u(i))
+    Friend Function Get_sBody_Dodatak() As String
+        Dim f = GetFirma()
+        Return String.Format("<br /><br />{0}<br />{1}<br />{2}", NullToPrazno(f.FirmaIme), NullToPrazno(f.Adresa), NullToPrazno(f.Email))
+    End Function
+
+    ''' <summary>
+    ''' Ukupna maloprodajna vrijednost stavki racuna (RMS_IZLAZMPV).
+    ''' </summary>
+    Friend Function PreracunUplateVirman(ByVal Stavke As DataTable) As Decimal
+        Dim zbir As Decimal = 0
+        If Stavke Is Nothing OrElse Not Stavke.Columns.Contains("RMS_IZLAZMPV") Then Return 0
+        For Each r As DataRow In Stavke.Rows
+            If r.RowState <> DataRowState.Deleted Then zbir += NullToNula(r("RMS_IZLAZMPV"))
         Next
-        If VelikaSlova Then s = s.ToUpper
-        Return s
+        Return FMDec(zbir, 2)
     End Function
 
     ''' <summary>
-    ''' Tekst skracen na najvise Duzina znakova.
+    ''' Oznaka poreske grupe fiskalnog uredjaja: tarifa artikla (prazna je E, opca stopa).
     ''' </summary>
-    Friend Function YXFisk(ByVal Tekst As Object, ByVal Duzina As Integer) As String
-        Dim s As String = NullToPrazno(Tekst)
-        If s.Length > Duzina Then s = s.Substring(0, Duzina)
-        Return s
-    End Function
-
-    Friend Function OcistiNazivZaFiskalne(ByVal Tekst As Object) As String
-        Return XYFisk(NullToPrazno(Tekst).Replace(";", " ").Replace(",", " ").Replace(vbCr, " ").Replace(vbLf, " ").Replace(vbTab, " ").Trim, False)
-    End Function
-
-    Friend Function OcistiNazivZaFiskalne2(ByVal Tekst As Object) As String
-        Return Text.RegularExpressions.Regex.Replace(XYFisk(Tekst, False), "[^A-Za-z0-9 /\-\.]", "")
-    End Function
-
-    Friend Function OcistiNazivZaBarKodCitace(ByVal Tekst As Object) As String
-        Return OcistiNazivZaFiskalne(Tekst).Replace(Chr(34), "").Replace("'", "")
+    Friend Function NamjestiTarifuNSC_Peldetix(ByVal Tarifa As Object) As String
+        Dim t As String = NullToPrazno(Tarifa).Trim.ToUpper
+        If t = "" Then t = "E"
+        Return t
     End Function
 
     ''' <summary>
-    ''' Odgovor servisa (poruke razdvojene sa |) u redove teksta.
+    ''' Dopuna poruke o zabrani brisanja: gdje je sifra vrsta jos upotrijebljena.
     ''' </summary>
-    Friend Function ParsirajCloudOdgovor(ByVal Odgovor As String) As String
-        Dim s As String = NullToPrazno(Odgovor)
-        Return String.Join(vbCrLf, s.Split("|"c).Select(Function(x) x.Trim).Where(Function(x) x <> ""))
+    Friend Function ProvjeraBrisanjaDetaljiZaRobno(ByVal Vrsta As String, ByVal Sifra As String) As String
+        Return String.Format("{0}: {1}", Vrsta, Sifra)
+    End Function
+
+    Friend Function GetUgovorTemplateTipNaziv(ByVal Tip As Object) As String
+        Return NullToPrazno(Tip)
     End Function
 
     ''' <summary>
-    ''' Rastavlja broj na cijeli dio i decimale pomnozene s Faktor (100 = dvije decimale).
+    ''' Fiskalne postavke firme na ovoj masini (FiskalnePostavke.xml u folderu firme, kako ih snima
+    ''' FiskalnePostavkeForm) u gDTFikalni i Fisk*G; bez fajla nema fiskalnog uredjaja.
     ''' </summary>
-    Friend Sub PripremiBroj(ByVal Broj As Object, ByRef Cijeli As Integer, ByRef Decimale As Integer, ByVal Faktor As Integer)
-        Dim d As Decimal = Math.Abs(NullToNula(Broj))
-        Dim zaokruzeno As Decimal = Math.Round(d * Faktor, 0, MidpointRounding.AwayFromZero)
-        Cijeli = CInt(Math.Floor(zaokruzeno / Faktor))
-        Decimale = CInt(zaokruzeno - CDec(Cijeli) * Faktor)
+    Friend Sub InicijalizacijaFiskalnihUredjaja()
+        Dim fajl As String = String.Format("{0}{1}\", gMyDocFolder, gFirmaGUID) & "FiskalnePostavke.xml"
+        FiskVrstaG = FiskalniPrinter.NEPOSTOJECI
+        FiskPeldetixModelG = String.Empty
+        FiskIOSAG = String.Empty
+        FiskOutG = String.Empty
+        FiskInG = String.Empty
+        Try
+            If Not File.Exists(fajl) Then Exit Sub
+            Dim dt As New DataTable
+            dt.ReadXml(fajl)
+            gDTFikalni = dt
+            If dt.Rows.Count = 0 Then Exit Sub
+            Dim r As DataRow = dt.Rows(0)
+            If dt.Columns.Contains("driver") AndAlso Not IsDBNull(r("driver")) Then FiskVrstaG = CType(NullToInt16(r("driver")), FiskalniPrinter)
+            If dt.Columns.Contains("model") Then FiskPeldetixModelG = NullToPrazno(r("model"))
+            If dt.Columns.Contains("iosa") Then FiskIOSAG = NullToPrazno(r("iosa"))
+            If dt.Columns.Contains("outfolder") Then FiskOutG = NullToPrazno(r("outfolder"))
+            If dt.Columns.Contains("infolder") Then FiskInG = NullToPrazno(r("infolder"))
+        Catch ex As Exception
+            ErrorLog("InicijalizacijaFiskalnihUredjaja", fajl, ex.ToString)
+        End Try
     End Sub
 
 #End Region

@@ -19,13 +19,5 @@ Partial Module modMain
     Friend fHotFolio As FolioForm
     Friend fHotGuestHistory As GuestHistoryForm
     Friend fHotExtraPrint As ExtraPrintForm
-    Friend fToDo As ToDoForm
-    Friend fConnect As ConnectForm
-    Friend fHotCleaning As CleaningList
-    Friend fHotArivals As ArrivalForm
-    Friend fHotFrontDesk As FrontDeskForm
-    Friend fHotRates As RatesForm
-    Friend fPomForm As PomocnaShowForm
-    Friend fPom2Form As PomocnaShow2Form
 
 End Module
