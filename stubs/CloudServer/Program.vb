@@ -35,12 +35,12 @@ Public Class Server
 
     Public Sub New(port As Integer, seed As String, users As String)
         Dim program = GetType(LineWin.colDogadjaji).Assembly
-        Dim zip = program.GetType("LineWin.modZipUnzip")?.GetMethod("Zip_DS_Byte", BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic)
-        Dim sifriraj = program.GetType("LineWin.modPomocneFunkcije")?.GetMethod("EncryptString", BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic, Nothing, {GetType(String)}, Nothing)
+        Dim pomocne = program.GetType("LineWin.modPomocneFunkcije")
+        Dim kripto = Function(ime As String) pomocne?.GetMethod(ime, BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic)
         _contracts = New Contracts(program)
-        _store = New Store(zip)
+        _store = New Store()
         If seed IsNot Nothing Then _store.Seed(seed)
-        _signIn = New SignIn(users, zip, sifriraj)
+        _signIn = New SignIn(users, kripto("EncryptString"), kripto("DecryptString"))
         _listener.Prefixes.Add("http://127.0.0.1:" & port & "/")
     End Sub
 

@@ -1,31 +1,37 @@
 ' Stand-in cloud server: a plain sign-in stand-in (users, passwords, companies and seats from
 ' users.xml), a licence server that always refuses, and the common service's online test.
+Imports System.Reflection
+
 Public Class SignIn
 
     ''' <summary>The version that the program compares with its VERZIJACLOUD_BL: this server's own version number.</summary>
     Public Const VerzijaServera As String = "0.9.12.92"
 
+    ''' <summary>A signed-in machine lapses this long after its last seat check, and then holds no seat.</summary>
+    Private Shared ReadOnly TrajanjePrijave As TimeSpan = TimeSpan.FromDays(1)
+
     Private ReadOnly _korisnici As New DataSet()
-    Private ReadOnly _zip As Reflection.MethodInfo
-    Private ReadOnly _prijavljeni As New Dictionary(Of String, HashSet(Of String))(StringComparer.OrdinalIgnoreCase)
+    Private ReadOnly _sifriraj As MethodInfo
+    Private ReadOnly _desifriraj As MethodInfo
+    ' company -> signed-in machines (FirmaID, UserName, MachineInfo, Expires), as SpisakLogovanihKorisnika lists them
+    Private ReadOnly _prijavljeni As New Dictionary(Of String, DataTable)(StringComparer.OrdinalIgnoreCase)
 
-    Private ReadOnly _sifriraj As Reflection.MethodInfo
-
-    ''' <param name="zip">the program's own DataSet zip (modZipUnzip.Zip_DS_Byte)</param>
-    ''' <param name="sifriraj">the program's own password encryption, in which the login keeps US_PASSWORD</param>
-    Public Sub New(fajl As String, zip As Reflection.MethodInfo, sifriraj As Reflection.MethodInfo)
+    ''' <param name="sifriraj">the program's own encryption (modPomocneFunkcije.EncryptString), in which the login keeps US_PASSWORD</param>
+    ''' <param name="desifriraj">the program's own decryption (modPomocneFunkcije.DecryptString), for the user list of ObrisiStareKorisnike</param>
+    Public Sub New(fajl As String, sifriraj As MethodInfo, desifriraj As MethodInfo)
         _korisnici.ReadXml(fajl, XmlReadMode.Auto)
-        _zip = zip
         _sifriraj = sifriraj
+        _desifriraj = desifriraj
+        If sifriraj Is Nothing Then Console.Error.WriteLine("CloudServer: modPomocneFunkcije.EncryptString is not in the program's build; US_PASSWORD goes out as in " & fajl)
     End Sub
 
     ''' <summary>Answers the operations that this stand-in serves itself; Nothing for the others.</summary>
     Public Function Obradi(op As Operacija, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
         Dim izlaz As New Dictionary(Of String, Object)
-        Dim u = Function(ime As String) If(ulaz.ContainsKey(ime), CStr(ulaz(ime)), "")
+        Dim u = Function(ime As String) If(ulaz.ContainsKey(ime) AndAlso ulaz(ime) IsNot Nothing, CStr(ulaz(ime)), "")
         Select Case op.Contract
             Case "ICloudLicence"
-                ' The licence server always refuses: no licence, nothing saved, no company list.
+                ' The licence server always refuses: no licence option, nothing saved, no company list.
                 izlaz("") = Odbij(op.ReturnType)
                 Return izlaz
             Case "ICloudCommon"
@@ -38,46 +44,53 @@ Public Class SignIn
         SyncLock _prijavljeni
             Select Case op.Name
                 Case "GetUserByUserNameWPasswordCheck"
-                    Dim red = Korisnik(u(op.Params(0).Name))
+                    ' "1" unknown user, "0" wrong password, else the zipped User, UserRights and UserSettings of the user.
+                    Dim red = Korisnik(u("newUserName"))
                     If red Is Nothing Then
                         izlaz("sMessage") = "1"
-                    ElseIf CStr(red("US_PASSWORD")) <> u(op.Params(1).Name) Then
+                    ElseIf CStr(red("US_PASSWORD")) <> u("newPassword") Then
                         izlaz("sMessage") = "0"
                     Else
                         izlaz("sMessage") = ""
-                        izlaz("") = _zip.Invoke(Nothing, {PodaciKorisnika(red)})
+                        izlaz("") = Zip.Spakuj(PodaciKorisnika(red))
                     End If
-                    For Each p In op.Params.Where(Function(x) x.IsByRef AndAlso Not izlaz.ContainsKey(x.Name))
-                        izlaz(p.Name) = izlaz("sMessage")
-                    Next
                 Case "MoguLiDodatiRekord"
                     ' 0: this machine may work; 1: every seat of the company is taken.
-                    Dim red = Korisnik(u("userName"))
-                    Dim mjesta = If(red Is Nothing, 0, CInt(red("SEATS")))
                     Dim masine = Prijavljeni(u("FirmaID"))
-                    If masine.Contains(u("userName") & "|" & u("MachineInfo")) OrElse masine.Count < mjesta Then
-                        masine.Add(u("userName") & "|" & u("MachineInfo"))
-                        izlaz("") = CShort(0)
-                    Else
-                        izlaz("") = CShort(1)
+                    For Each r In masine.Rows.Cast(Of DataRow)().Where(Function(x) CDate(x("Expires")) < Date.Now).ToList()
+                        masine.Rows.Remove(r)
+                    Next
+                    Dim moja = Masina(masine, u("userName"), u("MachineInfo"))
+                    If moja Is Nothing AndAlso masine.Rows.Count < Mjesta(u("FirmaID")) Then
+                        moja = masine.Rows.Add(u("FirmaID"), u("userName"), u("MachineInfo"), Date.Now)
                     End If
+                    If moja IsNot Nothing Then moja("Expires") = Date.Now.Add(TrajanjePrijave)
+                    izlaz("") = If(moja Is Nothing, 1S, 0S)
                     izlaz("sMessage") = ""
                 Case "OdlogujMe"
-                    Prijavljeni(u("FirmaID")).Remove(u("userName") & "|" & u("MachineInfo"))
+                    Dim masine = Prijavljeni(u("FirmaID"))
+                    Dim moja = Masina(masine, u("userName"), u("MachineInfo"))
+                    If moja IsNot Nothing Then masine.Rows.Remove(moja)
                 Case "SpisakLogovanihKorisnika"
-                    Dim t As New DataTable("Logovani")
-                    t.Columns.Add("US_LOGIN") : t.Columns.Add("MachineInfo")
-                    For Each m In Prijavljeni(u("zaFirmu"))
-                        t.Rows.Add(m.Split("|"c)(0), m.Split("|"c)(1))
-                    Next
-                    Dim ds As New DataSet() : ds.Tables.Add(t)
+                    Dim ds As New DataSet()
+                    ds.Tables.Add(Prijavljeni(u("zaFirmu")).Copy())
                     izlaz("") = ds
+                Case "ObrisiStareKorisnike"
+                    ' The user names come joined with "|" and encrypted by the program's EncryptString.
+                    If _desifriraj Is Nothing Then Throw New InvalidOperationException("modPomocneFunkcije.DecryptString is not in the program's build")
+                    Dim masine = Prijavljeni(u("FirmaID"))
+                    Dim imena = CStr(_desifriraj.Invoke(Nothing, {u("xKorisnici"), ""})).Split("|"c)
+                    For Each r In masine.Rows.Cast(Of DataRow)().Where(Function(x) imena.Contains(CStr(x("UserName")), StringComparer.OrdinalIgnoreCase)).ToList()
+                        masine.Rows.Remove(r)
+                    Next
                 Case "ShowUserCompanies", "PopisFirmiZaServis"
+                    ' The companies of the file: of one user (those where it has rights) or all of them.
                     Dim red = Korisnik(u("forUser"))
-                    Dim firme = _korisnici.Tables("Firme").Copy()
+                    Dim firme = _korisnici.Tables("Firma").DefaultView.ToTable("Firme", False, "FirmaID", "Naziv")
                     If op.Name = "ShowUserCompanies" Then
-                        For Each f In firme.Rows.Cast(Of DataRow)().ToList()
-                            If red Is Nothing OrElse CStr(f("USERID")) <> CStr(red("USERID")) Then firme.Rows.Remove(f)
+                        Dim njegove = _korisnici.Tables("UserRights").Rows.Cast(Of DataRow)().Where(Function(r) red IsNot Nothing AndAlso CStr(r("UserID")) = CStr(red("USERID"))).Select(Function(r) CStr(r("FirmaID"))).ToList()
+                        For Each f In firme.Rows.Cast(Of DataRow)().Where(Function(x) Not njegove.Contains(CStr(x("FirmaID")))).ToList()
+                            firme.Rows.Remove(f)
                         Next
                     End If
                     Dim ds As New DataSet() : ds.Tables.Add(firme)
@@ -90,9 +103,22 @@ Public Class SignIn
         Return izlaz
     End Function
 
-    Private Function Prijavljeni(firma As String) As HashSet(Of String)
-        If Not _prijavljeni.ContainsKey(firma) Then _prijavljeni(firma) = New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
+    Private Function Prijavljeni(firma As String) As DataTable
+        If Not _prijavljeni.ContainsKey(firma) Then
+            Dim t As New DataTable("Logovani")
+            t.Columns.Add("FirmaID") : t.Columns.Add("UserName") : t.Columns.Add("MachineInfo") : t.Columns.Add("Expires", GetType(Date))
+            _prijavljeni(firma) = t
+        End If
         Return _prijavljeni(firma)
+    End Function
+
+    Private Shared Function Masina(masine As DataTable, korisnik As String, info As String) As DataRow
+        Return masine.Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) String.Equals(CStr(r("UserName")), korisnik, StringComparison.OrdinalIgnoreCase) AndAlso CStr(r("MachineInfo")) = info)
+    End Function
+
+    Private Function Mjesta(firma As String) As Integer
+        Dim f = _korisnici.Tables("Firma").Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) String.Equals(CStr(r("FirmaID")), firma, StringComparison.OrdinalIgnoreCase))
+        Return If(f Is Nothing, 0, CInt(f("SEATS")))
     End Function
 
     Private Function Korisnik(ime As String) As DataRow
@@ -111,8 +137,7 @@ Public Class SignIn
             ds.Tables.Add(t)
         Next
         Dim u = ds.Tables("User").Rows(0)
-        If _sifriraj IsNot Nothing Then u("US_PASSWORD") = _sifriraj.Invoke(Nothing, {CStr(u("US_PASSWORD"))})
-        ds.Tables("User").Columns.Remove("SEATS")
+        If _sifriraj IsNot Nothing Then u("US_PASSWORD") = _sifriraj.Invoke(Nothing, {CStr(u("US_PASSWORD")), ""})
         Return ds
     End Function
 

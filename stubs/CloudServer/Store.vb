@@ -3,7 +3,6 @@
 ' Obrazac1450_Snimi, _Load, _Grid and _Brisi are one family); reads give back what was kept, deletes
 ' remove it, and a save that returns an id gives the next free one.
 Imports System.IO
-Imports System.Reflection
 
 Public Enum VrstaOperacije
     Citanje
@@ -20,12 +19,7 @@ Public Class Store
     ' company -> family -> kept data
     Private ReadOnly _podaci As New Dictionary(Of String, Dictionary(Of String, DataSet))(StringComparer.OrdinalIgnoreCase)
     Private ReadOnly _brojaci As New Dictionary(Of String, Integer)(StringComparer.OrdinalIgnoreCase)
-    Private ReadOnly _zip As MethodInfo
     Private ReadOnly _lock As New Object()
-
-    Public Sub New(zip As MethodInfo)
-        _zip = zip
-    End Sub
 
     ''' <summary>Seeds families from DataSet XML files: FOLDER\Family.xml for every company, FOLDER\company\Family.xml for one.</summary>
     Public Sub Seed(folder As String)
@@ -88,25 +82,37 @@ Public Class Store
         Dim vrsta = Razlozi(op.Name, porodica)
         Dim firma = ulaz.Where(Function(p) p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) >= 0 AndAlso TypeOf p.Value Is String).Select(Function(p) CStr(p.Value)).FirstOrDefault()
         If firma Is Nothing Then firma = ""
-        Dim filteri = ulaz.Where(Function(p) p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) < 0 AndAlso p.Value IsNot Nothing AndAlso (TypeOf p.Value Is String OrElse p.Value.GetType().IsPrimitive OrElse TypeOf p.Value Is Decimal OrElse TypeOf p.Value Is Guid) AndAlso Not {"", "-1", "0"}.Contains(CStr(p.Value))).ToList()
+        ' The values sent (not the ByRef ones, which come back): scalars filter a read or a delete, and a save of scalars alone keeps them.
+        Dim poslani = op.Params.Where(Function(p) Not p.IsByRef).Select(Function(p) p.Name).ToList()
+        Dim skalari = ulaz.Where(Function(p) poslani.Contains(p.Key) AndAlso p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) < 0 AndAlso p.Value IsNot Nothing AndAlso (TypeOf p.Value Is String OrElse p.Value.GetType().IsPrimitive OrElse TypeOf p.Value Is Decimal OrElse TypeOf p.Value Is Guid)).ToList()
+        Dim filteri = skalari.Where(Function(p) Not TypeOf p.Value Is Boolean AndAlso Not {"", "-1", "0"}.Contains(CStr(p.Value))).ToList()
         Dim izlaz As New Dictionary(Of String, Object)
         SyncLock _lock
-            Dim noviId As Integer = 0
+            Dim id As Object = Nothing
             Dim podaci = ulaz.Values.Where(Function(v) TypeOf v Is DataSet OrElse TypeOf v Is DataTable).ToList()
-            If vrsta = VrstaOperacije.Snimanje OrElse podaci.Count > 0 Then
+            If vrsta = VrstaOperacije.Snimanje AndAlso podaci.Count = 0 Then
+                ' A save of plain values keeps them as one row; flags such as isNew are not data.
+                Dim red As New DataTable(porodica)
+                For Each p In skalari.Where(Function(x) Not TypeOf x.Value Is Boolean)
+                    red.Columns.Add(p.Key, p.Value.GetType())
+                Next
+                If red.Columns.Count > 0 Then
+                    red.Rows.Add(red.Columns.Cast(Of DataColumn)().Select(Function(c) ulaz(c.ColumnName)).ToArray())
+                    podaci.Add(red)
+                End If
+            End If
+            If podaci.Count > 0 Then
                 Dim kljuc = firma & "|" & porodica
                 Dim ds = Kept(firma, porodica, True)
-                noviId = Math.Max(If(_brojaci.ContainsKey(kljuc), _brojaci(kljuc), 0), NajveciId(ds)) + 1
-                _brojaci(kljuc) = noviId
+                Dim brojac = Math.Max(If(_brojaci.ContainsKey(kljuc), _brojaci(kljuc), 0), NajveciId(ds))
+                Dim noviKljucevi As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
                 For Each v In podaci
-                    If TypeOf v Is DataSet Then
-                        For Each t As DataTable In CType(v, DataSet).Tables
-                            Spoji(ds, t, noviId)
-                        Next
-                    Else
-                        Spoji(ds, CType(v, DataTable), noviId)
-                    End If
+                    For Each t In If(TypeOf v Is DataSet, CType(v, DataSet).Tables.Cast(Of DataTable)().ToArray(), {CType(v, DataTable)})
+                        Dim k = Spoji(ds, t, brojac, noviKljucevi)
+                        If id Is Nothing Then id = k
+                    Next
                 Next
+                _brojaci(kljuc) = brojac
             ElseIf vrsta = VrstaOperacije.Brisanje Then
                 Dim ds = Kept(firma, porodica, False)
                 If ds IsNot Nothing Then
@@ -117,10 +123,10 @@ Public Class Store
                     Next
                 End If
             End If
-            Dim pogled = NapraviPogled(Kept(firma, porodica, False), porodica, filteri)
-            If op.ReturnType IsNot Nothing Then izlaz("") = Napravi(op.ReturnType, "Result", pogled, vrsta, noviId)
+            Dim pogled = NapraviPogled(Kept(firma, porodica, False), porodica, If(vrsta = VrstaOperacije.Citanje, filteri, New List(Of KeyValuePair(Of String, Object))))
+            If op.ReturnType IsNot Nothing Then izlaz("") = Napravi(op.ReturnType, "Result", pogled, vrsta, id)
             For Each p In op.Params.Where(Function(x) x.IsByRef)
-                izlaz(p.Name) = Napravi(p.Type, p.Name, pogled, vrsta, noviId, ulaz(p.Name))
+                izlaz(p.Name) = Napravi(p.Type, p.Name, pogled, vrsta, id, ulaz(p.Name))
             Next
         End SyncLock
         Return izlaz
@@ -141,35 +147,61 @@ Public Class Store
         Return {GetType(Integer), GetType(Long), GetType(Short), GetType(Decimal)}.Contains(t)
     End Function
 
-    ''' <summary>Keeps an incoming table: a row whose first column matches a kept row replaces it, others are added; an empty numeric key gets the new id.</summary>
-    Private Shared Sub Spoji(ds As DataSet, ulaz As DataTable, noviId As Integer)
+    ''' <summary>
+    ''' Keeps an incoming table and gives the key of its first row: a row whose first column matches a kept row
+    ''' replaces it, others are added; an empty or negative numeric key gets the next free id, and later tables'
+    ''' columns of that name (e.g. the items' header id) follow it.
+    ''' </summary>
+    Private Shared Function Spoji(ds As DataSet, ulaz As DataTable, ByRef brojac As Integer, noviKljucevi As Dictionary(Of String, Object)) As Object
+        Dim prvi As Object = Nothing
+        If ulaz.Columns.Count = 0 Then Return Nothing
         Dim t = ds.Tables(ulaz.TableName)
         If t Is Nothing Then
             t = ulaz.Clone()
             t.PrimaryKey = Nothing
+            t.Constraints.Clear()
             For Each c As DataColumn In t.Columns
                 c.AutoIncrement = False
                 c.ReadOnly = False
             Next
             ds.Tables.Add(t)
         End If
+        Dim imeKljuca = ulaz.Columns(0).ColumnName
         For Each r As DataRow In ulaz.Rows
             If r.RowState = DataRowState.Deleted Then Continue For
-            Dim kljuc = If(ulaz.Columns.Count > 0, r(0), Nothing)
-            If ulaz.Columns.Count > 0 AndAlso IsNumeric(ulaz.Columns(0).DataType) AndAlso (IsDBNull(kljuc) OrElse CLng(kljuc) <= 0) Then kljuc = noviId
-            Dim postojeci = If(IsDBNull(kljuc) OrElse kljuc Is Nothing, Nothing, t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Object.Equals(x(0), kljuc) OrElse CStr(x(0)) = CStr(kljuc)))
+            Dim kljuc = r(0)
+            If IsNumeric(ulaz.Columns(0).DataType) AndAlso (IsDBNull(kljuc) OrElse CLng(kljuc) <= 0) Then
+                brojac += 1
+                noviKljucevi(imeKljuca & "|" & CStr(If(IsDBNull(kljuc), "", kljuc))) = brojac
+                kljuc = brojac
+            End If
+            Dim postojeci = If(IsDBNull(kljuc), Nothing, t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) CStr(x(0)) = CStr(kljuc)))
             Dim novi = If(postojeci, t.NewRow())
             For Each c As DataColumn In ulaz.Columns
-                If t.Columns.Contains(c.ColumnName) Then novi(c.ColumnName) = r(c)
+                If Not t.Columns.Contains(c.ColumnName) Then Continue For
+                Dim v = r(c)
+                Dim nov As Object = Nothing
+                If c.Ordinal > 0 AndAlso noviKljucevi.TryGetValue(c.ColumnName & "|" & CStr(If(IsDBNull(v), "", v)), nov) Then v = nov
+                novi(c.ColumnName) = v
             Next
-            If ulaz.Columns.Count > 0 AndAlso Not IsDBNull(kljuc) Then novi(0) = kljuc
+            novi(0) = kljuc
             If postojeci Is Nothing Then t.Rows.Add(novi)
+            If prvi Is Nothing Then prvi = kljuc
         Next
         t.AcceptChanges()
-    End Sub
+        Return prvi
+    End Function
 
+    ''' <summary>The rows that the filters name: a filter matches the column of its name, or else, for an id (a name ending in ID), the first column.</summary>
     Private Shared Function Odabrani(t As DataTable, filteri As List(Of KeyValuePair(Of String, Object)), svi As Boolean) As List(Of DataRow)
-        Dim vazeci = filteri.Where(Function(f) t.Columns.Contains(f.Key)).ToList()
+        Dim vazeci As New List(Of KeyValuePair(Of String, Object))
+        For Each f In filteri
+            If t.Columns.Contains(f.Key) Then
+                vazeci.Add(f)
+            ElseIf f.Key.EndsWith("ID", StringComparison.OrdinalIgnoreCase) AndAlso t.Columns.Count > 0 Then
+                vazeci.Add(New KeyValuePair(Of String, Object)(t.Columns(0).ColumnName, f.Value))
+            End If
+        Next
         If vazeci.Count = 0 Then Return If(svi, t.Rows.Cast(Of DataRow)().ToList(), New List(Of DataRow))
         Return t.Rows.Cast(Of DataRow)().Where(Function(r) vazeci.All(Function(f) String.Equals(CStr(If(IsDBNull(r(f.Key)), "", r(f.Key))), CStr(f.Value), StringComparison.OrdinalIgnoreCase))).ToList()
     End Function
@@ -190,7 +222,7 @@ Public Class Store
         Return kopija
     End Function
 
-    Private Function Napravi(t As Type, ime As String, pogled As DataSet, vrsta As VrstaOperacije, noviId As Integer, Optional poslano As Object = Nothing) As Object
+    Private Function Napravi(t As Type, ime As String, pogled As DataSet, vrsta As VrstaOperacije, id As Object, Optional poslano As Object = Nothing) As Object
         If t Is GetType(String) Then
             ' ByRef messages stay empty on success; other ByRef strings keep what the caller sent.
             If ime = "Result" OrElse ime.IndexOf("mess", StringComparison.OrdinalIgnoreCase) >= 0 OrElse ime.IndexOf("msg", StringComparison.OrdinalIgnoreCase) >= 0 OrElse ime.IndexOf("poruk", StringComparison.OrdinalIgnoreCase) >= 0 OrElse ime.IndexOf("gresk", StringComparison.OrdinalIgnoreCase) >= 0 OrElse ime.IndexOf("err", StringComparison.OrdinalIgnoreCase) >= 0 Then Return ""
@@ -203,18 +235,20 @@ Public Class Store
             Return typed
         End If
         If t Is GetType(DataTable) Then Return pogled.Tables(0)
-        If t Is GetType(Byte()) Then Return If(_zip Is Nothing, New Byte() {}, CType(_zip.Invoke(Nothing, {pogled}), Byte()))
-        If t Is GetType(Boolean) Then Return True
+        If t Is GetType(Byte()) Then Return Zip.Spakuj(pogled)
+        If t Is GetType(Boolean) Then Return vrsta <> VrstaOperacije.Citanje OrElse pogled.Tables(0).Rows.Count > 0
         If t Is GetType(Date) Then Return Date.Now
         If {GetType(Integer), GetType(Long), GetType(Short), GetType(Decimal), GetType(Double), GetType(Single), GetType(Byte)}.Contains(t) Then
-            Return Convert.ChangeType(If(vrsta = VrstaOperacije.Snimanje, noviId, pogled.Tables(0).Rows.Count), t)
+            ' A save gives the id of the row it kept, a read or a delete the number of rows that it names.
+            Dim broj As Object = If(vrsta = VrstaOperacije.Snimanje AndAlso id IsNot Nothing AndAlso IsNumeric(id.GetType()), id, pogled.Tables(0).Rows.Count)
+            Return Convert.ChangeType(broj, t)
         End If
         If t.IsEnum Then Return [Enum].ToObject(t, 0)
         If t.IsArray Then Return Array.CreateInstance(t.GetElementType(), 0)
         If JeMessageContract(t) Then
             Dim o = Activator.CreateInstance(t)
             For Each c In Clanovi(t)
-                Postavi(c.Item5, o, Napravi(c.Item3, c.Item1, pogled, vrsta, noviId))
+                Postavi(c.Item5, o, Napravi(c.Item3, c.Item1, pogled, vrsta, id))
             Next
             Return o
         End If
