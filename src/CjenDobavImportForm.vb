@@ -64,17 +64,22 @@ Public Class CjenDobavImportForm
         Return dt
     End Function
 
-    Private Sub btnImport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnImport.Click
-        If dtImport Is Nothing OrElse dtImport.Rows.Count = 0 Then Exit Sub
+    ''' <summary>Upisuje ucitane redove u cjenovnik dobavljaca; True kad servis nema primjedbi (pozivalac je tada obavijesten).</summary>
+    Friend Function Importuj() As Boolean
         SetHourGlass(True)
         Dim poruka As String = classCjenovnik.CD_Import(dtImport, DobavljacSifra)
         SetHourGlass(False)
         If Not String.IsNullOrEmpty(poruka) Then
             WarningMessage(poruka)
-            Exit Sub
+            Return False
         End If
         If _CallBack IsNot Nothing Then _CallBack.Invoke(0)
-        Me.Close()
+        Return True
+    End Function
+
+    Private Sub btnImport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnImport.Click
+        If dtImport Is Nothing OrElse dtImport.Rows.Count = 0 Then Exit Sub
+        If Importuj() Then Me.Close()
     End Sub
 
     ''' <summary>Postojeci cjenovnik dobavljaca (classCjenovnik) stize ovdje; poruka se pokaze.</summary>

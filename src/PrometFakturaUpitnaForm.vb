@@ -63,17 +63,18 @@ Public Class PrometFakturaUpitnaForm
         Return String.Join(",", niz)
     End Function
 
-    Private Sub btnPrintaj_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnPrintaj.Click
+    ''' <summary>Izvjestaj prometa za unesene datume, oznacena skladista, naloge i obracunske jedinice (Nothing kad nesto nije izabrano).</summary>
+    Friend Function Izvjestaj() As XtraReport
         If dtOdDat.DateTime > dtDoDat.DateTime Then
             WarningMessage(LR(608) & " > " & LR(609))
-            Exit Sub
+            Return Nothing
         End If
         Dim nizSkladista As String = Oznaceni(gvSkladista, "SKL_ID")
         Dim nizObrJed As String = Oznaceni(gvObrJed, "VM")
         Dim nizNaloga As String = Oznaceni(gvNalozi, "VN")
         If nizSkladista = "" OrElse nizObrJed = "" Then
             WarningMessage(LR(175, -1))
-            Exit Sub
+            Return Nothing
         End If
 
         Dim vrsta As RMPrometFakturaReport.ReportName = RMPrometFakturaReport.ReportName.PrometFaktura
@@ -87,10 +88,15 @@ Public Class PrometFakturaUpitnaForm
                 isFakture = False
         End Select
 
+        Return New RMPrometFakturaReport(vrsta, dtOdDat.DateTime.Date, dtDoDat.DateTime.Date, txtPartneri.Text.Trim, nizSkladista, nizNaloga, nizObrJed, isFakture,
+                                         CShort(If(chkDnevna.Checked, 1, 0)), CShort(If(chkFiskalizirani.Checked, 1, 0)), chkPoDanima.Checked)
+    End Function
+
+    Private Sub btnPrintaj_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnPrintaj.Click
         SetHourGlass(True)
-        Dim report As XtraReport = New RMPrometFakturaReport(vrsta, dtOdDat.DateTime.Date, dtDoDat.DateTime.Date, txtPartneri.Text.Trim, nizSkladista, nizNaloga, nizObrJed, isFakture,
-                                                             CShort(If(chkDnevna.Checked, 1, 0)), CShort(If(chkFiskalizirani.Checked, 1, 0)), chkPoDanima.Checked)
+        Dim report As XtraReport = Izvjestaj()
         SetHourGlass(False)
+        If report Is Nothing Then Exit Sub
         Dim pt As New ReportPrintTool(report, False)
         pt.ShowRibbonPreview()
     End Sub

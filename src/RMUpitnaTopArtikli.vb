@@ -68,7 +68,7 @@ Public Class RMUpitnaTopArtikli
         End If
         If ds Is Nothing OrElse ds.Tables.Count = 0 Then Exit Sub
         ' Korisnik bez prava na profit ne vidi marzu, kao u RMTopArtikliReport.
-        If GetUser.UserRights(gFirmaGUID).Profit = 0 AndAlso ds.Tables(0).Columns.Contains("MARZA") Then
+        If ds.Tables(0).Columns.Contains("MARZA") AndAlso GetUser.UserRights(gFirmaGUID).Profit = 0 Then
             For Each dr As DataRow In ds.Tables(0).Rows
                 dr("MARZA") = 0D
             Next
