@@ -1,0 +1,587 @@
+Imports System.IO
+Imports System.ServiceModel
+Imports System.ServiceModel.Channels
+Imports System.Xml
+Imports System.Xml.Serialization
+Imports ICSharpCode.SharpZipLib.Zip
+Imports LineWin
+
+' The screens of issue 15 (part B), each through its own code. The services answer from a small host on
+' 127.0.0.1:8733/bl/ (the address the program's settings give to Get_BL_Service_URI) that replies to every
+' operation with the body (and header) a test sets, and keeps the request it got.
+<Collection("CloudBaseAddress 127.0.0.1:8733")>
+Public Class ScreensBTests
+    Implements IDisposable
+
+    Private Const Tempuri As String = "http://tempuri.org/"
+
+    <ServiceContract>
+    Public Interface IAnyOperation
+        <OperationContract(Action:="*", ReplyAction:="*")>
+        Function Process(ByVal request As Message) As Message
+    End Interface
+
+    <ServiceBehavior(InstanceContextMode:=InstanceContextMode.Single, ConcurrencyMode:=ConcurrencyMode.Multiple)>
+    Public Class AnyOperationHost
+        Implements IAnyOperation
+
+        Public LastAction As String
+        Public LastBody As String
+        Public Replies As New Dictionary(Of String, String)
+        Public ReplyHeaders As New Dictionary(Of String, XmlElement)
+
+        Public Function Process(ByVal request As Message) As Message Implements IAnyOperation.Process
+            LastAction = request.Headers.Action
+            Dim op As String = LastAction.Substring(LastAction.LastIndexOf("/"c) + 1)
+            LastBody = request.GetReaderAtBodyContents().ReadOuterXml()
+            Dim reply As Message = Message.CreateMessage(request.Version, LastAction & "Response", XmlReader.Create(New StringReader(Replies(op))))
+            If ReplyHeaders.ContainsKey(op) Then reply.Headers.Add(New ElementHeader(ReplyHeaders(op)))
+            Return reply
+        End Function
+    End Class
+
+    Private Class ElementHeader
+        Inherits MessageHeader
+
+        Private ReadOnly element As XmlElement
+
+        Public Sub New(ByVal element As XmlElement)
+            Me.element = element
+        End Sub
+
+        Public Overrides ReadOnly Property Name As String
+            Get
+                Return element.LocalName
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property [Namespace] As String
+            Get
+                Return element.NamespaceURI
+            End Get
+        End Property
+
+        Protected Overrides Sub OnWriteHeaderContents(ByVal writer As XmlDictionaryWriter, ByVal messageVersion As MessageVersion)
+            For Each n As XmlNode In element.ChildNodes
+                n.WriteTo(writer)
+            Next
+        End Sub
+    End Class
+
+    Private Shared ReadOnly Servisi As String() = {"CloudRM", "CloudRM5", "CloudRM6", "CloudRMServisi", "CloudRMServisi2", "CloudRMServisi3",
+                                                   "CloudRMServisi4", "CloudRMServisi7", "CloudAlati", "CloudArtikli", "CloudRefreshByte"}
+
+    Private ReadOnly service As New AnyOperationHost
+    Private ReadOnly host As ServiceHost
+
+    Public Sub New()
+        host = New ServiceHost(service, New Uri(modPomocneFunkcije.CloudBaseAddress() & "bl/"))
+        For Each s As String In Servisi
+            host.AddServiceEndpoint(GetType(IAnyOperation), New BasicHttpBinding With {.MaxReceivedMessageSize = Integer.MaxValue}, s & ".svc")
+        Next
+        host.Open()
+        modConstants.gFirmaGUID = "F-1"
+        modConstants.gLanguage = "BS"
+        modConstants.gMyDocFolder = Path.Combine(Path.GetTempPath(), "ScreensBTests" & Path.DirectorySeparatorChar)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        host.Close()
+    End Sub
+
+    ' Two rows of the given columns (values "<column>1", "<column>2", or 1 and 2 for an Integer column).
+    Private Shared Function Tabela(ByVal ime As String, ParamArray kolone As String()) As DataSet
+        Dim ds As New DataSet("NewDataSet")
+        Dim dt As DataTable = ds.Tables.Add(ime)
+        For Each k As String In kolone
+            dt.Columns.Add(k, If(k.EndsWith("_ID"), GetType(Integer), GetType(String)))
+        Next
+        For i As Integer = 1 To 2
+            dt.Rows.Add(kolone.Select(Function(k) If(k.EndsWith("_ID"), CObj(i), CObj(k & i))).ToArray())
+        Next
+        Return ds
+    End Function
+
+    ' A value as XmlSerializer writes it (a DataSet as schema plus diffgram) inside an element of the given name.
+    Private Shared Function Element(ByVal name As String, ByVal value As Object) As XmlElement
+        Dim doc As New XmlDocument
+        Using w As XmlWriter = doc.CreateNavigator().AppendChild()
+            Dim xs As New XmlSerializer(value.GetType(), New XmlRootAttribute(name) With {.Namespace = Tempuri})
+            xs.Serialize(w, value)
+        End Using
+        Return doc.DocumentElement
+    End Function
+
+    ' The reply of operation op: its result (a DataSet, or a plain value) and the ByRef values given.
+    Private Sub Odgovor(ByVal op As String, ByVal rezultat As Object, ParamArray byRef As String())
+        Dim sb As New Text.StringBuilder("<" & op & "Response xmlns=""" & Tempuri & """>")
+        If TypeOf rezultat Is DataSet Then
+            sb.Append(Element(op & "Result", rezultat).OuterXml)
+        ElseIf rezultat IsNot Nothing Then
+            sb.Append("<" & op & "Result>" & CStr(rezultat) & "</" & op & "Result>")
+        End If
+        For Each b As String In byRef
+            sb.Append(b)
+        Next
+        sb.Append("</" & op & "Response>")
+        service.Replies(op) = sb.ToString()
+    End Sub
+
+    Private Shared Function Redova(ByVal izvor As Object) As Integer
+        If TypeOf izvor Is DataView Then Return CType(izvor, DataView).Count
+        Return CType(izvor, DataTable).Rows.Count
+    End Function
+
+    Private Shared Function Skladista() As DataTable
+        Dim dt As New DataTable("Skladista")
+        dt.Columns.Add("SKL_ID", GetType(Integer))
+        dt.Columns.Add("SKL_NAZIV", GetType(String))
+        dt.Rows.Add(3, "Magacin")
+        dt.Rows.Add(5, "Prodavnica")
+        Return dt
+    End Function
+
+    <Fact>
+    Public Sub StatistikaRMFormShowsTheStatisticsOfTheService()
+        Odgovor("RM_Statistika", Tabela("Statistika", "SIFRA", "IZNOS"), "<sMessage></sMessage>")
+        Using f As New StatistikaRMForm
+            f.chkPredracuni.Checked = True
+            f.PopulateGrid()
+            Assert.Equal(Tempuri & "ICloudRM/RM_Statistika", service.LastAction)
+            Assert.Contains("<isPredracuni>true</isPredracuni>", service.LastBody)
+            Assert.Equal(2, Redova(f.gcStatistika.DataSource))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub KarticeRobnoPivotShowsTheCardsOfTheChosenWarehouses()
+        Dim ms As New MemoryStream
+        Tabela("Kartice", "SIFRA", "ULAZ").WriteXml(ms, XmlWriteMode.WriteSchema)
+        service.Replies("Report_KarticeRM_Byte") = "<Report_KarticeRM_ByteResponse xmlns=""" & Tempuri & """><Report_KarticeRM_ByteResult>" &
+            Convert.ToBase64String(ms.ToArray()) & "</Report_KarticeRM_ByteResult><isZip>false</isZip><sMessage></sMessage></Report_KarticeRM_ByteResponse>"
+        Using f As New KarticeRobnoPivot
+            f.gcSkladista.DataSource = Skladista()
+            f.gvSkladista.SelectAll()
+            f.txtSifre.Text = "A1"
+            f.PopulateGrid()
+            Assert.Contains("<NizSkladista>3,5</NizSkladista>", service.LastBody)
+            Assert.Equal(2, Redova(f.gcKartice.DataSource))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RMUpitnaTopArtikliShowsTheTopArticlesOfThePeriod()
+        Odgovor("Report_TopArtikli", Tabela("DT_TopArtikli", "SIFRA", "NAZIV"), "<sOdgovor></sOdgovor>")
+        Using f As New RMUpitnaTopArtikli With {.myVS = VrsteSkladista.MaloprodajnoSkladiste}
+            f.dtOdDat.DateTime = New Date(2025, 1, 1)
+            f.dtDoDat.DateTime = New Date(2025, 1, 31)
+            f.PopulateGrid()
+            Assert.Equal(Tempuri & "ICloudRM5/Report_TopArtikli", service.LastAction)
+            Assert.Contains("<VS>2</VS>", service.LastBody)
+            Assert.Equal(2, Redova(f.gcArtikli.DataSource))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub InventuraStanjeUpitnaListsTheInventoriesOfItsStoreKind()
+        Odgovor("PopulateGridInventuraStanje", Tabela("Inventure", "RMZ_ID", "RMZ_DOK"))
+        Using f As New InventuraStanjeUpitna With {.myVS = 3}
+            f.PopulateInventure()
+            Assert.Contains("<VS>3</VS>", service.LastBody)
+            Assert.Equal(2, Redova(f.gcInventure.DataSource))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RMUpitnaUgovoriZENDELORListsTheContracts()
+        Odgovor("UgovoriKupacaDobav_MRU", Tabela("Ugovori", "UG_ID", "UG_NAZIV"))
+        Using f As New RMUpitnaUgovoriZENDELOR
+            f.PopulateUgovori()
+            Assert.Equal(Tempuri & "ICloudRMServisi7/UgovoriKupacaDobav_MRU", service.LastAction)
+            Assert.Equal(2, Redova(f.gcUgovori.DataSource))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RMPovratNalogaFormShowsTheDocumentsOfTheChosenOrder()
+        Dim nalozi As New DataTable("Nalozi")
+        nalozi.Columns.Add("VN", GetType(String))
+        nalozi.Columns.Add("NALOG", GetType(String))
+        nalozi.Columns.Add("DATNALOG", GetType(Date))
+        nalozi.Rows.Add("50", "0007", New Date(2025, 3, 1))
+        service.ReplyHeaders("PovratNaloga_Grid") = Element("XDT", Tabela("Dokumenti", "RMZ_ID", "RMZ_DOK").Tables(0))
+        service.Replies("PovratNaloga_Grid") = "<ServisiResponseDT xmlns=""" & Tempuri & """><sOdgovor></sOdgovor></ServisiResponseDT>"
+        Using f As New RMPovratNalogaForm With {.myVS = VrsteSkladista.VeleprodajnoSkladiste}
+            f.gcNalozi.DataSource = nalozi
+            f.gvNalozi.FocusedRowHandle = 0
+            f.lueSkladiste.EditValue = 3S
+            f.PopulateDokumenti()
+            Assert.Contains("0007", service.LastBody)
+            Assert.Equal(2, Redova(f.gcDokumenti.DataSource))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PrometFakturaUpitnaFormAsksForTheChosenWarehousesAndUnits()
+        Dim ms As New MemoryStream
+        Tabela("PrometFakturaDT", "RBR", "DOK").WriteXml(ms, XmlWriteMode.WriteSchema)
+        service.Replies("Report_PrometFakturaByte") = "<Report_PrometFakturaByteResponse xmlns=""" & Tempuri & """><Report_PrometFakturaByteResult>" &
+            Convert.ToBase64String(ms.ToArray()) & "</Report_PrometFakturaByteResult><IsZip>false</IsZip><sMessage>prekid</sMessage></Report_PrometFakturaByteResponse>"
+        Using f As New PrometFakturaUpitnaForm With {.myPosiljalac = VrsteDokumenata.VeleprodajneFakture, .myVS = VrsteSkladista.VeleprodajnoSkladiste}
+            f.dtOdDat.DateTime = New Date(2025, 1, 1)
+            f.dtDoDat.DateTime = New Date(2025, 1, 31)
+            f.gcSkladista.DataSource = Skladista()
+            f.gvSkladista.SelectAll()
+            Dim oj As New DataTable("ObrJed")
+            oj.Columns.Add("VM", GetType(String))
+            oj.Rows.Add("4")
+            f.gcObrJed.DataSource = oj
+            f.gvObrJed.SelectAll()
+            f.Izvjestaj()
+            Assert.Equal(Tempuri & "ICloudRMServisi3/Report_PrometFakturaByte", service.LastAction)
+            Assert.Contains("<NizSkladista>3,5</NizSkladista>", service.LastBody)
+            Assert.Contains("<NizObrJed_PLU>4</NizObrJed_PLU>", service.LastBody)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub KnjizenjeRobnoFormPostsOnlyTheDocumentsItWasGiven()
+        Dim dt As New DataTable
+        dt.Columns.Add("ID", GetType(Integer))
+        dt.Columns.Add("DOK", GetType(String))
+        dt.Rows.Add(1, "F-1")
+        dt.Rows.Add(2, "F-2")
+        dt.Rows.Add(3, "F-3")
+        Using f As New KnjizenjeRobnoForm With {.DTKnjizenja = dt, .nizKnjizi = {"1", "3"}}
+            f.PripremiDokumente()
+            Assert.Equal({"F-1", "F-3"}, f.ZaKnjizenje.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("DOK"))).ToArray())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub KalkulacijeServisiFormMakesCostingItemsFromTheChosenOrders()
+        Odgovor("Kalkulacija_ServisIzNarudzbe", "")
+        Using f As New KalkulacijeServisiForm With {.myUZagID = 41, .mySkladiste = 3, .myVrstaSkladista = VrsteSkladista.VeleprodajnoSkladiste}
+            f.gcNarudzbe.DataSource = Tabela("Narudzbe", "RMZ_ID", "RMZ_DOK").Tables(0)
+            f.gvNarudzbe.SelectAll()
+            Assert.Equal("", f.Kreiraj())
+            Assert.Contains("<nizNarudzbi>1,2</nizNarudzbi>", service.LastBody)
+            Assert.Contains("<uZagID>41</uZagID>", service.LastBody)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NivelacijaServisiFormReturnsTheNewHeader()
+        Odgovor("Nivelacija_Nova", "77", "<sMessage></sMessage>")
+        Using f As New NivelacijaServisiForm With {.MyPosiljalac = "Nivelacija", .mySkladiste = 5}
+            f.memSifre.Text = "A1, A2"
+            Dim sMessage As String = ""
+            Assert.Equal(77, f.Kreiraj(sMessage))
+            Assert.Equal(Tempuri & "ICloudRM/Nivelacija_Nova", service.LastAction)
+            Assert.Contains("A2", service.LastBody)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NivelacijaCopyFormCopiesToTheChosenWarehouses()
+        Odgovor("Nivelacija_Copy", "")
+        Using f As New NivelacijaCopyForm With {.MyZagID = 12, .MySkladID = 3, .myVS = VrsteSkladista.MaloprodajnoSkladiste}
+            f.gcSkladista.DataSource = Skladista()
+            f.gvSkladista.SelectAll()
+            Dim ds As DataSet = f.SkladistaDS()
+            Assert.Equal(2, ds.Tables(0).Rows.Count)
+            Assert.Equal("", f.Kopiraj(ds))
+            Assert.Contains("<ZagID>12</ZagID>", service.LastBody)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CjenDobavImportFormImportsThePriceListOfTheSupplier()
+        Odgovor("CD_Import", "")
+        Dim pozvan As Integer = -1
+        Using f As New CjenDobavImportForm With {.DobavljacSifra = "D-9", .dtImport = Tabela("CjenovnikDobav", "KATBR", "NAZIV").Tables(0)}
+            f.SetCallBackDelegat = Sub(id As Integer) pozvan = id
+            Assert.True(f.Importuj())
+            Assert.Contains("<Dobavljac>D-9</Dobavljac>", service.LastBody)
+            Assert.Equal(0, pozvan)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ArtikliBarKodoviFormHandsTheEditedBarcodesBack()
+        Using f As New ArtikliBarKodoviForm With {.SifraArtikla = "A1"}
+            f.PopulateGrid()
+            f.dtBarKodovi.Rows.Add("3870001", "A1", 1S, 0D, "")
+            f.dtBarKodovi.Rows.Add("3870002", "A1", 6S, 0D, "paket")
+            Dim col = f.NovaKolekcija()
+            Assert.Equal(2, col.Count)
+            Assert.Equal(6S, col("3870002").Multiplikator)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BarCodeManagerSendsTheImportedBarcodes()
+        Odgovor("Barkodovi_ImportDT", "")
+        Using f As New BarCodeManager
+            Assert.Equal("", f.Importuj(Tabela("CSV", "ART_SIFRA", "ART_BARKOD").Tables(0)))
+            Assert.Equal(Tempuri & "ICloudRMServisi3/Barkodovi_ImportDT", service.LastAction)
+            Assert.Contains("ART_BARKOD2", service.LastBody)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BarKod128PrintsOneRowPerCopy()
+        Using f As New BarKod128
+            f.txtTekst.Text = "LOT-77"
+            f.spnKopija.EditValue = 3
+            Dim dt As DataTable = f.Redovi()
+            Assert.Equal(3, dt.Rows.Count)
+            Assert.Equal("LOT-77", dt.Rows(2)("BARKOD"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub KnjigaBarkodovaReportBindsTheBarcodeBook()
+        Dim dt As New DataTable
+        For Each k As String In {"SIFRA", "NAZIV", "JM", "BARKOD"}
+            dt.Columns.Add(k, GetType(String))
+        Next
+        dt.Rows.Add("A1", "Mlijeko", "kom", "3870001")
+        Using r As New KnjigaBarkodovaReport(dt, True, False)
+            Assert.Equal("KnjigaBarkodova", r.DataMember)
+            Assert.Equal("3870001", CType(r.DataSource, DataSet).Tables("KnjigaBarkodova").Rows(0)("BARKOD"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RMFZOReportShowsTheFZORows()
+        Odgovor("FZO_Report", Tabela("FZO", "SIFRA", "IZNOS"), "<sMessage></sMessage>")
+        Using r As New RMFZOReport(New Date(2025, 1, 1), New Date(2025, 1, 31), "3,5")
+            Assert.Contains("<NizSkladista>3,5</NizSkladista>", service.LastBody)
+            Assert.Equal(2, CType(r.DataSource, DataSet).Tables("FZO").Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RMZZOReportShowsTheZZORows()
+        Odgovor("ZZO_Report", Tabela("ZZO", "SIFRA", "IZNOS"), "<sMessage></sMessage>")
+        Using r As New RMZZOReport(New Date(2025, 1, 1), New Date(2025, 1, 31), "3")
+            Assert.Equal(Tempuri & "ICloudRM5/ZZO_Report", service.LastAction)
+            Assert.Equal("ZZO", r.DataMember)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RMKaloReportShowsTheShrinkageRows()
+        Odgovor("Kalo_Report", Tabela("Kalo", "SIFRA", "KALO"), "<sMessage></sMessage>")
+        Using r As New RMKaloReport(New Date(2025, 1, 1), New Date(2025, 1, 31), "3", "G1", "61", VrsteSkladista.VeleprodajnoSkladiste, True)
+            Assert.Contains("<xNizVD>61</xNizVD>", service.LastBody)
+            Assert.Equal(2, CType(r.DataSource, DataSet).Tables("Kalo").Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RMIKULObrazacReportShowsTheFormOfTheArticle()
+        Odgovor("IKULObrazac_Report", Tabela("IKUL", "DATUM", "ULAZ"))
+        Using r As New RMIKULObrazacReport("A1", New Date(2025, 1, 1), New Date(2025, 1, 31), "3")
+            Assert.Contains("<ZaSifru>A1</ZaSifru>", service.LastBody)
+            Assert.Equal("IKUL", r.DataMember)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RMZadrugeReportShowsTheCooperativeDocument()
+        Odgovor("Report_Zadruge", Tabela("Zadruge", "SIFRA", "KOLICINA"), "<sMessage></sMessage>")
+        Using r As New RMZadrugeReport(19, True)
+            Assert.Contains("<ZagID>19</ZagID>", service.LastBody)
+            Assert.Equal(2, CType(r.DataSource, DataSet).Tables("Zadruge").Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ReversiOtpremaRptShowsTheItemsOfTheRevers()
+        Dim ds As New DataSet("NewDataSet")
+        Dim dt As DataTable = ds.Tables.Add("DTRevers")
+        For Each k As String In {"REZ_DOK", "REZ_PRIMALACOPIS", "RES_SIFRA", "RES_SIFRAOPIS"}
+            dt.Columns.Add(k, GetType(String))
+        Next
+        dt.Columns.Add("REZ_DATDOK", GetType(Date))
+        dt.Rows.Add("R-3", "Servis d.o.o.", "A1", "Busilica", New Date(2025, 2, 3))
+        Odgovor("PrintRevers", ds)
+        Using r As New ReversiOtpremaRpt(3, 0)
+            Assert.Contains("R-3", r.txtSubTitle.Text)
+            Assert.Equal("DTRevers", r.DataMember)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RMRadniNalogServisiranjaTABShowsTheServiceOrderTable()
+        Dim dt As DataTable = Tabela("RNServisa", "RMS_SIFRA", "ART_NAZIV", "GARANCIJA", "RMZ_DOK").Tables(0)
+        service.ReplyHeaders("Report_RadniNaloziServisa") = Element("DT", dt)
+        service.Replies("Report_RadniNaloziServisa") = "<ResponseDT xmlns=""" & Tempuri & """><Odgovor></Odgovor></ResponseDT>"
+        Using r As New RMRadniNalogServisiranjaTAB(8, False, False)
+            Dim rn As DataTable = CType(r.DataSource, DataSet).Tables("RNServisa")
+            Assert.Equal(2, rn.Rows.Count)
+            Assert.Equal("", rn.Rows(0)("GARANCIJA"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RMPromjenaStatusaPredracunaSetsTheStatusOfTheChosenProFormas()
+        Odgovor("PromjeniStatusPredracuna", "")
+        Dim dt As New DataTable
+        dt.Columns.Add("RMZ_ID", GetType(Integer))
+        dt.Columns.Add("RMZ_ISPORUKA_STATUS", GetType(Integer))
+        dt.Rows.Add(31, 0)
+        Using f As New RMPromjenaStatusaPredracuna With {.DTPred = dt}
+            f.gcPredracuni.DataSource = dt
+            f.gvPredracuni.SelectAll()
+            Assert.Equal(1, f.Promijeni(4))
+            Assert.Contains("<ZagID>31</ZagID>", service.LastBody)
+            Assert.Equal(4, dt.Rows(0)("RMZ_ISPORUKA_STATUS"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RMZbirneFaktureKnjiziFormPostsTheCollectiveInvoice()
+        Odgovor("FakturaZbirna_Knjizi", "")
+        Using f As New RMZbirneFaktureKnjiziForm With {.myKupac = "K-5", .myNizSkladista = "3", .myodDat = New Date(2025, 1, 1), .mydoDat = New Date(2025, 1, 31)}
+            f.txtNalog.Text = "0001"
+            Assert.Equal("", f.Knjizi())
+            Assert.Contains("<Partner>K-5</Partner>", service.LastBody)
+            Assert.Contains("<Nalog>0001</Nalog>", service.LastBody)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SkladAkcijeFormShowsTheActionsOfItsWarehouse()
+        Dim ds As New DataSet("NewDataSet")
+        Dim dt As DataTable = ds.Tables.Add("tblSkladAkcije")
+        dt.Columns.Add("SA_ID", GetType(Integer))
+        dt.Columns.Add("SA_SKLADISTE", GetType(Integer))
+        dt.Rows.Add(1, 3)
+        dt.Rows.Add(2, 5)
+        Dim zip As New MemoryStream
+        Using z As New ZipOutputStream(zip)
+            z.IsStreamOwner = False
+            z.PutNextEntry(New ZipEntry("tblSkladAkcije.xml"))
+            ds.WriteXml(z, XmlWriteMode.WriteSchema)
+            z.CloseEntry()
+        End Using
+        Odgovor("Refresh_SkladAkcije", Convert.ToBase64String(zip.ToArray()), "<sMessage></sMessage>")
+        Using f As New SkladAkcijeForm With {.mySkladiste = 5}
+            f.PopulateGrid()
+            Assert.Equal(1, f.dtAkcije.Rows.Count)
+            Assert.Equal(2, f.dtAkcije.Rows(0)("SA_ID"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub KnjigaRokovaSingleWritesTheExpiryOfTheItem()
+        Odgovor("ROK_Update", "")
+        Using f As New KnjigaRokovaSingle With {.myID = 88}
+            Assert.Equal("", f.Snimi("01.02.2026"))
+            Assert.Contains("<StaID>88</StaID>", service.LastBody)
+            Assert.Contains("<ROK>01.02.2026</ROK>", service.LastBody)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub KnjigaRokovaKretanjeShowsTheExpiryMovesOfTheArticle()
+        Odgovor("ROK_PopulateROKKRetanje", Tabela("Kretanje", "DOK", "ROK"))
+        Using f As New KnjigaRokovaKretanje
+            f.txtSifra.Text = "A1"
+            f.cboGodina.Properties.Items.Add("2025")
+            f.cboGodina.SelectedIndex = 0
+            f.PopulateGrid()
+            Assert.Contains("<Godina>2025</Godina>", service.LastBody)
+            Assert.Equal(2, Redova(f.gcKretanje.DataSource))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NarudzbeDobavAutoFormOrdersForTheSupplier()
+        Odgovor("NarudzbeDob_Auto", "")
+        Using f As New NarudzbeDobavAutoForm With {.myZagID = 14, .myDobavljac = "D-2"}
+            f.gcSkladista.DataSource = Skladista()
+            f.gvSkladista.SelectAll()
+            Assert.Equal("", f.Kreiraj())
+            Assert.Contains("<xNizSklad>3,5</xNizSklad>", service.LastBody)
+            Assert.Contains("<Dobavljac>D-2</Dobavljac>", service.LastBody)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub KontrolaKolicinaZaNarudzbeShowsTheControlAndRefreshesTheOrder()
+        Odgovor("Narudzbe_KontrolniSaCentralnimSkladistem", Tabela("Kontrola", "SIFRA", "KOLICINA"), "<sMsg></sMsg>")
+        Dim osvjezeno As Boolean = False
+        Using f As New KontrolaKolicinaZaNarudzbe With {.myDobavljac = "D-2", .mySkladPreneseno = 5}
+            f.RepopulateCallback = Sub(s As String) osvjezeno = True
+            f.lueCentralno.EditValue = 3S
+            f.PopulateGrid()
+            Assert.Contains("<zaDobavljaca>D-2</zaDobavljaca>", service.LastBody)
+            Assert.Equal(2, Redova(f.gcKontrola.DataSource))
+            Assert.True(osvjezeno)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NarudzbeDobavWizardPregledShowsTheOrderOfTheSupplier()
+        Odgovor("ZbirneNar_PregledPoDobavljacu", Tabela("Pregled", "SIFRA", "KOLICINA"))
+        Using f As New NarudzbeDobavWizardPregled With {.myNAZID = 6}
+            f.PopulateGrid()
+            Assert.Contains("<NazID>6</NazID>", service.LastBody)
+            Assert.Equal(2, Redova(f.gcPregled.DataSource))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NarudzbeDobavZbirnaDetaljiShowsTheItemPerShop()
+        Odgovor("ZbirneNar_DetaljiStavke", Tabela("Detalji", "SKLADISTE", "KOLICINA"))
+        Using f As New NarudzbeDobavZbirnaDetalji(False) With {.myNAZID = 6, .myNASID = 60, .mySifra = "A1"}
+            f.PopulateGrid()
+            Assert.Contains("<NasID>60</NasID>", service.LastBody)
+            Assert.Equal(2, Redova(f.gcDetalji.DataSource))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RMNarudzbeKupacaWizardSendsTheNewOrder()
+        Odgovor("NarudzbeKupacaWizardKreiranje", "")
+        Using f As New RMNarudzbeKupacaWizard
+            Assert.Equal("", f.Kreiraj(Tabela("Stavke", "RMS_SIFRA", "RMS_IZLAZ")))
+            Assert.Equal(Tempuri & "ICloudRMServisi4/NarudzbeKupacaWizardKreiranje", service.LastAction)
+            Assert.Contains("RMS_SIFRA2", service.LastBody)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RMServisnaFormShowsTheResultOfTheRun()
+        Dim dt As DataTable = Tabela("Prenos", "RMZ_ID", "RMZ_DOK").Tables(0)
+        Using f As New RMServisnaForm
+            f.PorukaKraja(dt, "gotovo")
+            Assert.Same(dt, f.gcPrenos.DataSource)
+            Assert.Equal("gotovo", f.lblPoruka.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CjenovnikServisiFormGivesTheServiceTheChosenPrices()
+        Dim dt As New DataTable("SkladCijene")
+        dt.Columns.Add("SKC_SIFRA", GetType(String))
+        dt.Columns.Add("SKC_SKLADISTE", GetType(Short))
+        dt.Rows.Add("A1", 3S)
+        dt.Rows.Add("A2", 3S)
+        Using f As New CjenovnikServisiForm With {.mySkladiste = 3}
+            f.gcCijene.DataSource = dt
+            f.gvCijene.SelectAll()
+            f.lueSkladisteNa.EditValue = 5S
+            f.spnVrijednost.EditValue = 12.5D
+            Dim p As DataTable = f.ParametriDT()
+            Assert.Equal(2, p.Rows.Count)
+            Assert.Equal(5S, p.Rows(1)("SKLADISTE_NA"))
+            Assert.Equal(12.5D, p.Rows(1)("VRIJEDNOST"))
+        End Using
+    End Sub
+
+End Class
