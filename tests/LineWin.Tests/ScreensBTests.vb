@@ -113,14 +113,14 @@ Public Class ScreensBTests
     End Function
 
     ' The reply of operation op: its result (a DataSet, or a plain value) and the ByRef values given.
-    Private Sub Odgovor(ByVal op As String, ByVal rezultat As Object, ParamArray byRef As String())
+    Private Sub Odgovor(ByVal op As String, ByVal rezultat As Object, ParamArray vraceno As String())
         Dim sb As New Text.StringBuilder("<" & op & "Response xmlns=""" & Tempuri & """>")
         If TypeOf rezultat Is DataSet Then
             sb.Append(Element(op & "Result", rezultat).OuterXml)
         ElseIf rezultat IsNot Nothing Then
             sb.Append("<" & op & "Result>" & CStr(rezultat) & "</" & op & "Result>")
         End If
-        For Each b As String In byRef
+        For Each b As String In vraceno
             sb.Append(b)
         Next
         sb.Append("</" & op & "Response>")
