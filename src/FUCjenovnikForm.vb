@@ -704,7 +704,7 @@ Public Class FUCjenovnikForm
             Case 1
                 DeleteUserSettings()
             Case 2
-                GView.ColumnsCustomization(New Drawing.Point(GControl.Width, Me.Top + GControl.Top + 300))       'FIX BUG 09102012
+                GView.ColumnsCustomization(New System.Drawing.Point(GControl.Width, Me.Top + GControl.Top + 300))       'FIX BUG 09102012
             Case 3
                 ' PopulateGrid reuses myFilter, so inactive items stay visible for the rest of
                 ' this form's life.

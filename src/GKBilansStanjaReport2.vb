@@ -46,15 +46,15 @@ Public Class GKBilansStanjaReport2
         End If
 
         If fldBOLDE.Text = "1" Then
-            fldPozicija.Font = New Drawing.Font("Tahoma", 7, FontStyle.Bold, GraphicsUnit.Point, 238)
-            fldTek.Font = New Drawing.Font("Tahoma", 7, FontStyle.Bold, GraphicsUnit.Point, 238)
-            fldPre.Font = New Drawing.Font("Tahoma", 7, FontStyle.Bold, GraphicsUnit.Point, 238)
+            fldPozicija.Font = New System.Drawing.Font("Tahoma", 7, FontStyle.Bold, GraphicsUnit.Point, 238)
+            fldTek.Font = New System.Drawing.Font("Tahoma", 7, FontStyle.Bold, GraphicsUnit.Point, 238)
+            fldPre.Font = New System.Drawing.Font("Tahoma", 7, FontStyle.Bold, GraphicsUnit.Point, 238)
         Else
             ' Regular must be set again because the same labels print on every row; otherwise bold
             ' from a total row would carry over.
-            fldPozicija.Font = New Drawing.Font("Tahoma", 7, FontStyle.Regular, GraphicsUnit.Point, 238)
-            fldTek.Font = New Drawing.Font("Tahoma", 7, FontStyle.Regular, GraphicsUnit.Point, 238)
-            fldPre.Font = New Drawing.Font("Tahoma", 7, FontStyle.Regular, GraphicsUnit.Point, 238)
+            fldPozicija.Font = New System.Drawing.Font("Tahoma", 7, FontStyle.Regular, GraphicsUnit.Point, 238)
+            fldTek.Font = New System.Drawing.Font("Tahoma", 7, FontStyle.Regular, GraphicsUnit.Point, 238)
+            fldPre.Font = New System.Drawing.Font("Tahoma", 7, FontStyle.Regular, GraphicsUnit.Point, 238)
         End If
     End Sub
 End Class

@@ -71,8 +71,8 @@ Partial Public Class GKKUFKIFForm
                 LookUpGrad.Visible = True
                 lblMjestoIzdavanja.Text = LR(2160) 'Mjesto izdavanja
                 ' For KIF the place-of-issue label and lookup are moved to fixed coordinates.
-                lblMjestoIzdavanja.Location = New Drawing.Point(31, 236)
-                LookUpGrad.Location = New Drawing.Point(140, 233)
+                lblMjestoIzdavanja.Location = New System.Drawing.Point(31, 236)
+                LookUpGrad.Location = New System.Drawing.Point(140, 233)
                 ' The city lookup is filled only for KIF, the only ledger that shows it.
                 PopulateLookUpGrad()
 

@@ -211,7 +211,7 @@ Public Class GuestHistoryForm
                 Me.StartPosition = GetUser().UserSettings(GetUser().UserID & "|" & Me.Name.ToString & "|StartUp").Value1
                 Me.ClientSize = New Size(GetUser().UserSettings(GetUser().UserID & "|" & Me.Name.ToString & "|Size").Value1, _
                                      GetUser().UserSettings(GetUser().UserID & "|" & Me.Name.ToString & "|Size").Value2)
-                Me.Location = New Drawing.Point(GetUser().UserSettings(GetUser().UserID & "|" & Me.Name.ToString & "|Location").Value1, _
+                Me.Location = New System.Drawing.Point(GetUser().UserSettings(GetUser().UserID & "|" & Me.Name.ToString & "|Location").Value1, _
                                             GetUser().UserSettings(GetUser().UserID & "|" & Me.Name.ToString & "|Location").Value2)
             Catch ex As System.Exception
             End Try

@@ -246,7 +246,7 @@ Public Class PoslovniProstoriForm
             lblTIP.Text = MyTip2
             GCObjekti.Enabled = False
 
-            xTC.Location = New Drawing.Point(191, 106)
+            xTC.Location = New System.Drawing.Point(191, 106)
             GCPoslovni.Visible = False
             xTC.Visible = True
 
@@ -462,7 +462,7 @@ Public Class PoslovniProstoriForm
                     Case "1" 'OBRIŠI
                         DeleteUserSettings()
                     Case "2"
-                        GView.ColumnsCustomization(New Drawing.Point(GCPoslovni.Width, GCPoslovni.Top + Me.Top))
+                        GView.ColumnsCustomization(New System.Drawing.Point(GCPoslovni.Width, GCPoslovni.Top + Me.Top))
                     Case "3" 'FILTER
                         myFilterPoslovni = ""
                         ' The "3" option clears any row filter and then re-evaluates the buttons.
@@ -486,10 +486,10 @@ Public Class PoslovniProstoriForm
 
             Try
                 Me.StartPosition = CInt(GetUser.UserSettings(GetUser.UserID & "|" & Me.Name.ToString & "|StartUp").Value1)
-                Me.ClientSize = New Drawing.Size(CInt(GetUser.UserSettings(GetUser.UserID & "|" & Me.Name.ToString & "|Size").Value1), CInt(GetUser.UserSettings(GetUser.UserID & "|" & Me.Name.ToString & "|Size").Value2))
+                Me.ClientSize = New System.Drawing.Size(CInt(GetUser.UserSettings(GetUser.UserID & "|" & Me.Name.ToString & "|Size").Value1), CInt(GetUser.UserSettings(GetUser.UserID & "|" & Me.Name.ToString & "|Size").Value2))
 
 
-                Me.Location = New Drawing.Point(CInt(GetUser.UserSettings(GetUser.UserID & "|" & Me.Name.ToString & "|Location").Value1), CInt(GetUser.UserSettings(GetUser.UserID & "|" & Me.Name.ToString & "|Location").Value2))
+                Me.Location = New System.Drawing.Point(CInt(GetUser.UserSettings(GetUser.UserID & "|" & Me.Name.ToString & "|Location").Value1), CInt(GetUser.UserSettings(GetUser.UserID & "|" & Me.Name.ToString & "|Location").Value2))
             Catch ex As Exception
             End Try
 
