@@ -15,7 +15,6 @@ Partial Public Class MainForm
     Private Sub OsnovniPromjenaFirme_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles OsnovniPromjenaFirme.ItemClick
         SetHourGlass(True)
         Dim f As DevExpress.XtraEditors.XtraForm
-        Dim result As Short
 
         ' Child forms are closed first so none of them is still using the caches and settings
         ' released below.
@@ -36,6 +35,17 @@ Partial Public Class MainForm
             Me.SyncOnLineOffLineThread.Abort()
         Catch ex As Exception
         End Try
+
+        PrijavaUFirmu()
+    End Sub
+
+    ''' <summary>
+    ''' The start of work in a company, at the program's start and after a company switch: company
+    ''' choice, login, licence, code lists, rights, login check, online/offline sync, settings,
+    ''' fiscal devices, POS and ribbon items.
+    ''' </summary>
+    Friend Sub PrijavaUFirmu()
+        Dim result As Short
 
         Using IzborFirmiForm As New IzborFirmiForm
             IzborFirmiForm.ShowDialog()
