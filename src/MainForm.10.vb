@@ -239,7 +239,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub btnALJIBPIB_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnALJIBPIB_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnALJIBPIB.ItemClick
 
         Dim GreskaServisa As String = ""
 
@@ -309,7 +309,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ALZZOIRmport_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ALZZOIRmport_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALZZOIRImport.ItemClick
 
         If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)

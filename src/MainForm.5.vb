@@ -578,7 +578,7 @@ Partial Class MainForm
         End If
     End Sub
 
-    Private Sub GKExcelInjector_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub GKExcelInjector_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles GKExcelInjector.ItemClick
         If gOnlineOffLine = 1 Then
             SetHourGlass(True)
             Dim GKExcelInjectorA As GKExcelInject = New GKExcelInject

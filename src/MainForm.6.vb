@@ -504,7 +504,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' This handler has no Handles clause, so it runs only if attached with AddHandler.
     ''' </summary>
-    Private Sub gkElektroKUFKIF_ItemClick(sender As Object, e As ItemClickEventArgs)
+    Private Sub gkElektroKUFKIF_ItemClick(sender As Object, e As ItemClickEventArgs) Handles gkElektroKUFKIF.ItemClick
         If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim myform As New GKElektroKUFKIF
@@ -720,7 +720,7 @@ Partial Public Class MainForm
     ''' This handler and the two after it have no Handles clause, so each runs only if attached with
     ''' AddHandler.
     ''' </summary>
-    Private Sub btnFUServisStronoAvansneFakture_ItemClick(sender As Object, e As ItemClickEventArgs)
+    Private Sub btnFUServisStronoAvansneFakture_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnFUServisStronoAvansneFakture.ItemClick
         If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim myform As New ALServisStornoAvansneFakture
             myform.myFaktureUsluga = True
@@ -731,7 +731,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub btnFUAvansneStornoAvansne_ItemClick(sender As Object, e As ItemClickEventArgs)
+    Private Sub btnFUAvansneStornoAvansne_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnFUAvansneStornoAvansne.ItemClick
         If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim myform As New ALAvansneFakturePovezivanje
             myform.MdiParent = Me
@@ -741,7 +741,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub btnALImportFileMaker_ItemClick(sender As Object, e As ItemClickEventArgs)
+    Private Sub btnALImportFileMaker_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnALImportFileMaker.ItemClick
         If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim myform As New ALImportFileMaker
             myform.MdiParent = Me

@@ -420,7 +420,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub btnPROUtroseniMaterijal_ItemClick(sender As Object, e As ItemClickEventArgs)
+    Private Sub btnPROUtroseniMaterijal_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnPROUtroseniMaterijal.ItemClick
         If gOnlineOffLine = 1 Then
             SetHourGlass(True)
             Dim frmUtroseniMaterijalPRO As New UtroseniMaterijalPRO()

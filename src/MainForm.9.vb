@@ -637,7 +637,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ALCRMPartner_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ALCRMPartner_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALCRMPartner.ItemClick
         If gOnlineOffLine = 1 Then
             Dim fCRMp As New CRMPartnerForm
             fCRMp.MdiParent = Me
@@ -667,7 +667,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ALCRMRute_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ALCRMRute_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALCRMRute.ItemClick
         If gOnlineOffLine = 1 Then
             Dim fr As New CRMRuteForm
             fr.MdiParent = Me
@@ -677,7 +677,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ALCRMVitrine_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ALCRMVitrine_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALCRMVitrine.ItemClick
         If gOnlineOffLine = 1 Then
             Dim fv As New CRMVitrineForm
             fv.MdiParent = Me
