@@ -12,4 +12,27 @@ Partial Public Class MainForm
         MeLoading = False
     End Sub
 
+    ''' <summary>
+    ''' Shows each ribbon page only to a user whose menu right in company gFirmaGUID allows it.
+    ''' DefinicijaPravaPoLicenci runs after it and hides the pages of modules without a licence.
+    ''' </summary>
+    Friend Sub DefinicijaPravaPoMenijima()
+        With GetUser.UserRights(gFirmaGUID)
+            RibonAplikacije.Pages(rpGK.Text).Visible = .mnuGK <> 0
+            RibonAplikacije.Pages(rpFU.Text).Visible = .mnuTravel <> 0
+            RibonAplikacije.Pages(rpVP.Text).Visible = .mnuVP <> 0
+            RibonAplikacije.Pages(rpMP.Text).Visible = .mnuMP <> 0
+            RibonAplikacije.Pages(rpPRO.Text).Visible = .mnuPRO <> 0
+            RibonAplikacije.Pages(rpSiS.Text).Visible = .mnuSS <> 0
+            RibonAplikacije.Pages(rpPLACE.Text).Visible = .mnuPlate <> 0
+            RibonAplikacije.Pages(rpSIF.Text).Visible = .mnuSIF <> 0
+            RibonAplikacije.Pages(rpALATI.Text).Visible = .mnuAlati <> 0
+            RibonAplikacije.Pages(rpWEB.Text).Visible = .mnuWeb <> 0
+            RibonAplikacije.Pages(rpHOTEL.Text).Visible = .mnuHotel <> 0
+            RibonAplikacije.Pages(rpREAL.Text).Visible = .mnuReal <> 0
+            RibonAplikacije.Pages(rpBuild.Text).Visible = .mnuBuild <> 0
+            RibonAplikacije.Pages(rpSERVISI.Text).Visible = .mnuAutoServis <> 0
+        End With
+    End Sub
+
 End Class
