@@ -34,13 +34,16 @@ Namespace DevExpress.XtraReports.UI
         Private rowKey As Integer
         Private nextRun As Integer
         Private breakPending As Boolean
-        Private inPageBand As Boolean
         Private reportHeaderOnFirstPage As Boolean
         Private ReadOnly repeating As New List(Of GroupHeaderBand)
         Private ReadOnly runKeys As New Dictionary(Of Band, Integer)
         Private ReadOnly entries As New Dictionary(Of Band, Integer)
-        ' multi-column detail: current column, top and height of the current line of columns
-        Private colIndex As Integer, colTop, colHeight As Single
+        Private ReadOnly opened As New Dictionary(Of GroupHeaderBand, Integer)
+        Private pageHeaderItems As New List(Of PageItem)
+        Private cancelled As New HashSet(Of XRControl)
+        ' multi-column detail: current column, top and height of the current line of columns;
+        ' down then across: whether columns are being filled and how far down the current one is
+        Private colIndex As Integer, colTop, colHeight, colY As Single, downActive As Boolean
 
         Public Sub New(report As XtraReport)
             R = report
@@ -224,32 +227,49 @@ Namespace DevExpress.XtraReports.UI
                             last += 1
                         End While
                         lvl.GroupStart(g) = i : lvl.GroupEnd(g) = last
+                        ' a page break before a group footer starts each group after the first on a new page
+                        ' (GKObrJed3Report sets it when each group is to print separately)
+                        Dim count As Integer = 0
+                        opened.TryGetValue(g, count)
+                        opened(g) = count + 1
+                        Dim f = FooterOf(footers, g)
+                        If f IsNot Nothing AndAlso f.Visible AndAlso (f.PageBreak = PageBreak.BeforeBand OrElse (f.PageBreak = PageBreak.BeforeBandExceptFirstEntry AndAlso count > 0)) Then
+                            FlushColumns()
+                            If y > contentTop Then BreakPage()
+                        End If
                         runKeys(g) = nextRun : nextRun += 1
                         repeating.Remove(g)
                         PrintBand(g)
                         If g.RepeatEveryPage Then repeating.Add(g)
                     Next
                 End If
-                If lvl.PageFirst < 0 Then lvl.PageFirst = i
-                lvl.PageLast = i
                 PrintBand(detail)
                 For Each d In details
                     If d.Visible Then
-                        If d.OnBeforePrint() AndAlso d.Visible Then PrintLevel(d, DetailRows(d, lvl))
+                        If d.OnBeforePrint() AndAlso d.Visible Then
+                            Dim childRows = DetailRows(d, lvl)
+                            If childRows.Count > 0 Then PrintLevel(d, childRows)
+                        End If
                     End If
                 Next
             Next
             lvl.Index = n - 1
-            For gi = groups.Count - 1 To 0 Step -1
-                PrintBand(FooterOf(footers, groups(gi)), True)
-                repeating.Remove(groups(gi))
-            Next
-            For Each f In footers.Where(Function(x) Not groups.Any(Function(g) g.Level = x.Level))
-                PrintBand(f, True)
-            Next
+            If n > 0 Then
+                For gi = groups.Count - 1 To 0 Step -1
+                    PrintBand(FooterOf(footers, groups(gi)), True)
+                    repeating.Remove(groups(gi))
+                Next
+                For Each f In footers.Where(Function(x) Not groups.Any(Function(g) g.Level = x.Level))
+                    PrintBand(f, True)
+                Next
+            End If
             Dim rf = owner.Bands.OfType(Of ReportFooterBand).FirstOrDefault()
             PrintBand(rf, atBottom:=rf IsNot Nothing AndAlso rf.PrintAtBottom)
-            levels.Remove(lvl)
+            If owner Is R AndAlso rf IsNot Nothing AndAlso rf.Visible AndAlso pageHeader IsNot Nothing AndAlso pageHeader.PrintOn = PrintOnPages.NotWithReportFooter Then
+                page.Items.RemoveAll(Function(it) pageHeaderItems.Contains(it))
+            End If
+            ' the report's own rows stay for the last page footer
+            If owner IsNot R Then levels.Remove(lvl)
         End Sub
 
         Private Shared Function FooterOf(footers As List(Of GroupFooterBand), g As GroupHeaderBand) As GroupFooterBand
@@ -264,30 +284,29 @@ Namespace DevExpress.XtraReports.UI
 
         Private Sub NewPage()
             page = New Page With {.Width = pageW * k, .Height = pageH * k}
+            pageHeaderItems = New List(Of PageItem)
             pages.Add(page)
             For Each l In levels
                 l.PageFirst = -1 : l.PageLast = -1
             Next
             colIndex = 0
             y = mT
-            inPageBand = True
             If topMargin IsNot Nothing AndAlso topMargin.Controls.Count > 0 Then PlaceAt(topMargin, 0, 0)
             If pageHeader IsNot Nothing AndAlso Not (pageHeader.PrintOn = PrintOnPages.NotWithReportHeader AndAlso pages.Count = 1 AndAlso reportHeaderOnFirstPage) Then
+                Dim before = page.Items.Count
                 If pageHeader.Visible AndAlso pageHeader.OnBeforePrint() AndAlso pageHeader.Visible Then y += PlaceAt(pageHeader, 0, y)
+                pageHeaderItems = page.Items.Skip(before).ToList()
             End If
             For Each g In repeating.ToList()
                 y += PlaceAt(g, 0, y)
             Next
-            inPageBand = False
             contentTop = y
         End Sub
 
         Private Sub EndPage()
             FlushColumns()
-            inPageBand = True
             If pageFooter IsNot Nothing AndAlso pageFooter.Visible AndAlso pageFooter.OnBeforePrint() AndAlso pageFooter.Visible Then PlaceAt(pageFooter, 0, pageH - mB - pageFooter.HeightF)
             If bottomMargin IsNot Nothing AndAlso bottomMargin.Controls.Count > 0 Then PlaceAt(bottomMargin, 0, pageH - mB)
-            inPageBand = False
         End Sub
 
         Private Sub BreakPage()
@@ -296,8 +315,9 @@ Namespace DevExpress.XtraReports.UI
         End Sub
 
         Private Sub FlushColumns()
-            If colIndex > 0 Then y = colTop + colHeight
+            If colIndex > 0 OrElse downActive Then y = colTop + colHeight
             colIndex = 0
+            downActive = False
         End Sub
 
         ''' <summary>Columns of a multi-column detail band, and their width.</summary>
@@ -325,13 +345,28 @@ Namespace DevExpress.XtraReports.UI
             Dim colW As Single
             Dim cols = If(TypeOf b Is DetailBand, Columns(CType(b, DetailBand), colW), 1)
             If cols = 1 Then FlushColumns()
-            If (b.PageBreak = PageBreak.BeforeBand AndAlso y > contentTop) OrElse (b.PageBreak = PageBreak.BeforeBandExceptFirstEntry AndAlso count > 0) Then
+            If Not TypeOf b Is GroupFooterBand AndAlso ((b.PageBreak = PageBreak.BeforeBand AndAlso y > contentTop) OrElse (b.PageBreak = PageBreak.BeforeBandExceptFirstEntry AndAlso count > 0)) Then
                 FlushColumns()
                 BreakPage()
             End If
             Dim items As New List(Of PageItem)
             Dim h = RenderBand(b, items)
-            If cols > 1 Then
+            If cols > 1 AndAlso CType(b, DetailBand).MultiColumn.Layout = ColumnLayout.DownThenAcross Then
+                ' down the first column to the foot of the page, then down the next
+                Dim spacing = CType(b, DetailBand).MultiColumn.ColumnSpacing
+                If Not downActive Then colTop = y : colY = y : colHeight = 0 : colIndex = 0 : downActive = True
+                If colY + h > Bottom AndAlso colY > colTop Then
+                    colIndex += 1
+                    colY = colTop
+                    If colIndex >= cols Then
+                        BreakPage()
+                        colTop = y : colY = y : colHeight = 0 : colIndex = 0 : downActive = True
+                    End If
+                End If
+                Place(items, colIndex * (colW + spacing), colY)
+                colY += h
+                colHeight = Math.Max(colHeight, colY - colTop)
+            ElseIf cols > 1 Then
                 Dim spacing = CType(b, DetailBand).MultiColumn.ColumnSpacing
                 If colIndex = 0 Then
                     If y + h > Bottom AndAlso y > contentTop Then BreakPage()
@@ -346,6 +381,13 @@ Namespace DevExpress.XtraReports.UI
                 If atBottom AndAlso y < Bottom - h Then y = Bottom - h
                 Place(items, 0, y)
                 y += h
+            End If
+            If TypeOf b Is DetailBand Then
+                Dim lvl = levels.LastOrDefault(Function(l) l.Owner Is b.Parent)
+                If lvl IsNot Nothing Then
+                    If lvl.PageFirst < 0 Then lvl.PageFirst = lvl.Index
+                    lvl.PageLast = lvl.Index
+                End If
             End If
             b.OnAfterPrint()
             If breakPending OrElse b.PageBreak = PageBreak.AfterBand OrElse (b.PageBreak = PageBreak.AfterBandExceptLastEntry AndAlso Not lastEntry) Then
@@ -381,6 +423,12 @@ Namespace DevExpress.XtraReports.UI
             For Each c In b.Controls
                 Evaluate(c, b)
             Next
+            ' every control's BeforePrint runs before any is drawn, so a handler may change another control's text
+            Dim saved = cancelled
+            cancelled = New HashSet(Of XRControl)
+            For Each c In b.Controls.ToList()
+                RaiseBeforePrint(c)
+            Next
             If b.BackColor.A > 0 Then items.Add(New PageItem With {.Kind = ItemKind.Box, .Bounds = New RectangleF(0, 0, (pageW - mL - mR) * k, b.HeightF * k), .BackColor = b.BackColor, .RowKey = rowKey})
             Dim placed As New List(Of Tuple(Of XRControl, List(Of PageItem), Single))
             For Each c In b.Controls.ToList()
@@ -407,8 +455,33 @@ Namespace DevExpress.XtraReports.UI
                 Next
                 If p.Item3 > 0 OrElse shift > 0 Then height = Math.Max(height, c.Y + c.HeightF + shift + p.Item3)
             Next
+            ' controls anchored to the bottom follow a band that grew: anchored top and bottom they stretch, else they move down
+            Dim grown = (height - b.HeightF) * k
+            If grown > 0 Then
+                For Each p In placed.Where(Function(t) (t.Item1.AnchorVertical And VerticalAnchorStyles.Bottom) <> 0)
+                    Dim stretch = (p.Item1.AnchorVertical And VerticalAnchorStyles.Top) <> 0
+                    For Each it In p.Item2
+                        If it.Kind = ItemKind.Line Then
+                            it.LineTo = New PointF(it.LineTo.X, it.LineTo.Y + grown)
+                            If Not stretch OrElse it.LineFrom.X <> it.LineTo.X Then it.LineFrom = New PointF(it.LineFrom.X, it.LineFrom.Y + grown)
+                        ElseIf stretch Then
+                            it.Bounds.Height += grown
+                        Else
+                            it.Bounds.Offset(0, grown)
+                        End If
+                    Next
+                Next
+            End If
+            cancelled = saved
             Return height
         End Function
+
+        Private Sub RaiseBeforePrint(c As XRControl)
+            If Not c.OnBeforePrint() Then cancelled.Add(c)
+            For Each child In c.Controls.ToList()
+                RaiseBeforePrint(child)
+            Next
+        End Sub
 
 #End Region
 
@@ -612,12 +685,12 @@ Namespace DevExpress.XtraReports.UI
             If c.BorderDashStyle = BorderDashStyle.Dash Then dash = DashStyle.Dash
             Return New PageItem With {.Kind = ItemKind.Text, .Bounds = New RectangleF(r.X * k, r.Y * k, r.Width * k, r.Height * k), .Text = text, .Font = c.Font,
                 .ForeColor = c.ForeColor, .BackColor = c.BackColor, .Borders = c.Borders, .BorderColor = c.BorderColor, .BorderWidth = c.BorderWidth * 0.75!, .DashStyle = dash,
-                .Alignment = c.TextAlignment, .WordWrap = c.WordWrap, .PadLeft = pad.Left * pk, .PadRight = pad.Right * pk, .PadTop = pad.Top * pk, .PadBottom = pad.Bottom * pk}
+                .Alignment = c.TextAlignment, .WordWrap = c.WordWrap, .Angle = If(TypeOf c Is XRLabel, CType(c, XRLabel).Angle, 0), .PadLeft = pad.Left * pk, .PadRight = pad.Right * pk, .PadTop = pad.Top * pk, .PadBottom = pad.Bottom * pk}
         End Function
 
         ''' <summary>Renders a control at an offset (report units) into items; returns how much it grew, or -1 when it does not print.</summary>
         Private Function RenderControl(c As XRControl, ox As Single, oy As Single, items As List(Of PageItem)) As Single
-            If Not c.OnBeforePrint() OrElse Not c.Visible Then Return -1
+            If cancelled.Contains(c) OrElse Not c.Visible Then Return -1
             Dim r As New RectangleF(ox + c.X, oy + c.Y, c.WidthF, c.HeightF)
             Dim grow As Single = 0
             Select Case True
@@ -664,13 +737,12 @@ Namespace DevExpress.XtraReports.UI
                     Dim rowY = r.Y
                     For Each row In rows
                         Dim rh = CSng(r.Height * row.Weight / rowWeights)
-                        row.OnBeforePrint()
                         Dim cells = row.Controls.OfType(Of XRTableCell).ToList()
                         Dim cellWeights = Math.Max(0.0001, cells.Sum(Function(x) x.Weight))
                         Dim cellX = r.X
                         For Each cell In cells
                             Dim cw = CSng(r.Width * cell.Weight / cellWeights)
-                            If cell.OnBeforePrint() AndAlso cell.Visible Then
+                            If Not cancelled.Contains(cell) AndAlso cell.Visible Then
                                 items.Add(TextItem(cell, cell.Text, New RectangleF(cellX, rowY, cw, rh)))
                                 For Each child In cell.Controls
                                     RenderControl(child, cellX, rowY, items)
@@ -705,7 +777,7 @@ Namespace DevExpress.XtraReports.UI
         Private Function AddText(c As XRControl, text As String, r As RectangleF, items As List(Of PageItem)) As Single
             Dim it = TextItem(c, text, r)
             Dim grow As Single = 0
-            If c.CanGrow AndAlso Not String.IsNullOrEmpty(text) Then
+            If c.CanGrow AndAlso Not String.IsNullOrEmpty(text) AndAlso it.Angle = 0 Then
                 Dim need = PageRenderer.MeasureHeight(text, it.Font, it.Bounds.Width - it.PadLeft - it.PadRight, c.WordWrap) + it.PadTop + it.PadBottom
                 If need > it.Bounds.Height + 0.5 Then
                     grow = (need - it.Bounds.Height) / k
