@@ -41,7 +41,8 @@ Public Class GKBrutoBilansForm
             Case 1
                 Return New GKPDVObrazacReport(odDat, doDat, txtObrJed.Text.Trim)
             Case 101, 102
-                Return New GKBilansKupaca(odDat, doDat, chkPromet.Checked, CShort(myPodVrsta - 100), 0, chkSvakiPosebno.Checked)
+                ' The partner type is the account type: 152 customers, 153 suppliers.
+                Return New GKBilansKupaca(odDat, doDat, chkPromet.Checked, CShort(If(myPodVrsta = 101, 152, 153)), 0, chkSvakiPosebno.Checked)
             Case Else
                 Return New GKBrutoBilans(0, odDat, doDat, txtObrJed.Text.Trim, chkSvakiPosebno.Checked, False, chkPromet.Checked, "", 0, GetFirma.DomVal)
         End Select
