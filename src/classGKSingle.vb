@@ -192,6 +192,8 @@ Public Class classGKSingle
     End Function
 
 
+#End Region
+
     ''' <summary>
     ''' The VAT books for an entry: the active accounts of type 152 (output, KIF) or 153 (input, KUF)
     ''' as VM (the book number, K_PLUKASE, which partners store), DM ("account - name") and TIP;

@@ -47,10 +47,35 @@ Public Class ClassTests
         Assert.Equal(0, clsFEFO3.StatusStavke(sifra, New Date(2027, 3, 1), New Date(2027, 3, 2), New Date(2027, 3, 9), 6))
     End Sub
 
+    <Fact>
+    Public Sub CheckMarkSelectionKeepsTheMarkedRowsInOrder()
+        Dim dt As New DataTable("Stavke")
+        dt.Columns.Add("ID", GetType(Integer))
+        dt.Rows.Add(10)
+        dt.Rows.Add(20)
+        dt.Rows.Add(30)
+        Dim grid As New DevExpress.XtraGrid.GridControl()
+        Dim view As New DevExpress.XtraGrid.Views.Grid.GridView()
+        grid.MainView = view
+        grid.DataSource = dt
+        Dim sel As New GridCheckMarkSelection(view, False)
+
+        sel.SelectRow(2, True)
+        sel.SelectRow(0, True)
+        sel.SelectRow(2, True)
+        Assert.Equal(2, sel.SelectedCount)
+        Assert.Equal(30, CType(sel.GetSelectedRow(0), DataRowView)("ID"))
+        Assert.True(sel.IsRowSelected(0))
+        Assert.False(sel.IsRowSelected(1))
+        sel.SelectRow(2, False)
+        Assert.Equal(1, sel.SelectedCount)
+        sel.ClearSelection()
+        Assert.Equal(0, sel.SelectedCount)
+    End Sub
 #If ISSUE8_CLASSES Then
     ' These need classes that are still on src/NotYetBuilt.props (they wait for the modules and the
-    ' DevExpress stand-in); define ISSUE8_CLASSES once classSklad, classPartneri and
-    ' GridCheckMarkSelection are in the build.
+    ' DevExpress stand-in); define ISSUE8_CLASSES once classSklad and classPartneri are in the
+    ' build.
 
     <Fact>
     Public Sub WarehouseLookupKeepsActiveWarehousesOfTheKindAndLeavesOneOut()
@@ -93,31 +118,6 @@ Public Class ClassTests
         Assert.Equal("", New classPartneri("K2", True).Naziv)
     End Sub
 
-    <Fact>
-    Public Sub CheckMarkSelectionKeepsTheMarkedRowsInOrder()
-        Dim dt As New DataTable("Stavke")
-        dt.Columns.Add("ID", GetType(Integer))
-        dt.Rows.Add(10)
-        dt.Rows.Add(20)
-        dt.Rows.Add(30)
-        Dim grid As New DevExpress.XtraGrid.GridControl()
-        Dim view As New DevExpress.XtraGrid.Views.Grid.GridView(grid)
-        grid.MainView = view
-        grid.DataSource = dt
-        Dim sel As New GridCheckMarkSelection(view, False)
-
-        sel.SelectRow(2, True)
-        sel.SelectRow(0, True)
-        sel.SelectRow(2, True)
-        Assert.Equal(2, sel.SelectedCount)
-        Assert.Equal(30, CType(sel.GetSelectedRow(0), DataRowView)("ID"))
-        Assert.True(sel.IsRowSelected(0))
-        Assert.False(sel.IsRowSelected(1))
-        sel.SelectRow(2, False)
-        Assert.Equal(1, sel.SelectedCount)
-        sel.ClearSelection()
-        Assert.Equal(0, sel.SelectedCount)
-    End Sub
 #End If
 
 End Class

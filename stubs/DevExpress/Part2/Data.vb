@@ -51,6 +51,7 @@ Namespace DevExpress.Data
         [String]
         [Decimal]
         [Object]
+        [Boolean]
     End Enum
 
 End Namespace

@@ -219,6 +219,11 @@ Namespace DevExpress.XtraGrid.Columns
                     Dim pd = OwnerView.FindProperty(FieldName)
                     If pd IsNot Nothing Then Return pd.PropertyType
                 End If
+                Select Case UnboundType
+                    Case DevExpress.Data.UnboundColumnType.Boolean : Return GetType(Boolean)
+                    Case DevExpress.Data.UnboundColumnType.Decimal : Return GetType(Decimal)
+                    Case DevExpress.Data.UnboundColumnType.String : Return GetType(String)
+                End Select
                 Return GetType(Object)
             End Get
         End Property

@@ -758,6 +758,11 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return col.DisplayFormat.Format(ItemValue(item, col, col.FieldName))
         End Function
 
+        ' The row's object in the data source (a DataRowView for a table).
+        Public Function GetRow(rowHandle As Integer) As Object
+            Return ItemAt(rowHandle)
+        End Function
+
         Public Function GetDataRow(rowHandle As Integer) As DataRow
             Dim drv = TryCast(ItemAt(rowHandle), DataRowView)
             Return If(drv IsNot Nothing, drv.Row, Nothing)
