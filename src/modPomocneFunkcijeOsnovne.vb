@@ -421,11 +421,7 @@ Partial Module modPomocneFunkcije
     ''' <summary>
     ''' AES (kljuc i IV iz SHA-256 kljuca), rezultat u Base64. Bez kljuca koristi gRegName.
     ''' </summary>
-    Friend Function EncryptString(ByVal Tekst As String) As String
-        Return EncryptString(Tekst, "")
-    End Function
-
-    Friend Function EncryptString(ByVal Tekst As String, ByVal Kljuc As String) As String
+    Friend Function EncryptString(ByVal Tekst As String, Optional ByVal Kljuc As String = "") As String
         Using aes As Aes = Aes.Create()
             aes.Key = KljucKriptovanja(Kljuc, 32)
             aes.IV = KljucKriptovanja(StrReverse(NullToPrazno(If(String.IsNullOrEmpty(Kljuc), gRegName, Kljuc))), 16)
@@ -436,11 +432,7 @@ Partial Module modPomocneFunkcije
         End Using
     End Function
 
-    Friend Function DecryptString(ByVal Tekst As Object) As String
-        Return DecryptString(Tekst, "")
-    End Function
-
-    Friend Function DecryptString(ByVal Tekst As Object, ByVal Kljuc As String) As String
+    Friend Function DecryptString(ByVal Tekst As Object, Optional ByVal Kljuc As String = "") As String
         Dim s As String = NullToPrazno(Tekst)
         If s = "" Then Return String.Empty
         Using aes As Aes = Aes.Create()
