@@ -823,10 +823,10 @@ Module modConstants
         Pravo_pregleda = SamoCitanje
         Pravo_registracije_bez_mogucnosti_ispravke = Novi
         Dodavanje = Novi
-        Upisivanje = Novi_Izmjena
-        Brisanje = Novi_Izmjena_Brisanje
-        PristupSvimBazama = 6
-        Pravo_datum_dokumenta_PP_PR_otpremnica_RN = 7
+        Upisivanje = Novi
+        Brisanje = Novi_Brisanje
+        PristupSvimBazama = Novi_Izmjena_Brisanje
+        Pravo_datum_dokumenta_PP_PR_otpremnica_RN = 6
     End Enum
 
     ''' <summary>
