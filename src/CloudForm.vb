@@ -181,13 +181,6 @@ Public Class CloudForm
 
 #Region "REST/SOAP Services Methods"
 
-    Friend Function GetManagementURI_LOCAL(ByVal Servis As String) As String
-        Dim URI As String = String.Empty
-        URI = String.Format("https://services.vendor.example/ba2/{0}.svc", Servis)
-
-        Return URI
-    End Function
-
 #End Region
 
 #Region "Events - Grid"

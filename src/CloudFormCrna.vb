@@ -23,12 +23,6 @@ Public Class CloudFormCrna
         deDatum.SelectAll()
     End Sub
 
-    Friend Function GetManagementURI_LOCAL(Servis As String) As String
-        Dim myManagementAddress As String = String.Empty
-        ' For example, "CloudLicence" becomes the base address followed by /CloudLicence.svc.
-        Return String.Format("{0}/{1}.svc", "https://licence.example/ba2", Servis)
-    End Function
-
     Private Sub btnIzlaz_Click(sender As Object, e As EventArgs) Handles btnIzlaz.Click
         Me.Close()
     End Sub
