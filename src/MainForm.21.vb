@@ -35,4 +35,16 @@ Partial Public Class MainForm
         End With
     End Sub
 
+    ''' <summary>
+    ''' Applies the rights by function to the commands of a report menu, and of the menus inside it.
+    ''' </summary>
+    Private Sub DefinicijaPravaPoFunkcijiIzvjestaji(ByVal vBarSubItem As DevExpress.XtraBars.BarSubItem)
+        For Each vBarItemLink As DevExpress.XtraBars.BarItemLink In vBarSubItem.ItemLinks
+            If TypeOf vBarItemLink.Item Is DevExpress.XtraBars.BarSubItem Then
+                DefinicijaPravaPoFunkcijiIzvjestaji(CType(vBarItemLink.Item, DevExpress.XtraBars.BarSubItem))
+            End If
+            DefinicijaPravaPoFunkcijiStavka(vBarItemLink)
+        Next
+    End Sub
+
 End Class

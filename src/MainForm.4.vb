@@ -21,11 +21,34 @@ Partial Public Class MainForm
                     vBarBase = vBarItemLink.Item
                     ' Only an item whose runtime type is exactly BarSubItem matches this full-name
                     ' test, so a type derived from it is not passed on. The sub-item also still
-                    ' goes through the Select Case below by its own name.
+                    ' goes through DefinicijaPravaPoFunkcijiStavka by its own name.
                     If vBarBase.GetType.FullName = "DevExpress.XtraBars.BarSubItem" Then
                         vBarSubItem = vBarBase
                         DefinicijaPravaPoFunkcijiIzvjestaji(vBarSubItem)
                     End If
+                    DefinicijaPravaPoFunkcijiStavka(vBarItemLink)
+                Next vBarItemLink
+            Next RPGroup
+        Next
+        'kraj definisanje prava pristupa stavkama menija sa tabom Sistemski
+        If GetUser.UserRights(gFirmaGUID).Sistemski = 0 Then
+            OsnovniLog.Enabled = False
+            OsnovniAdminManager.Enabled = False
+            OsnovniMojaFirma.Enabled = False
+        Else
+            OsnovniLog.Enabled = True
+            OsnovniAdminManager.Enabled = True
+            OsnovniMojaFirma.Enabled = True
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Enables one ribbon command by the signed-in user's rights in company gFirmaGUID, for the
+    ''' commands of the groups and of their report menus alike.
+    ''' </summary>
+    Private Sub DefinicijaPravaPoFunkcijiStavka(ByVal vBarItemLink As BarItemLink)
+                    Dim vBarItemName As String = vBarItemLink.Item.Name
                     Select Case vBarItemName
                         Case btnVPFakture.Name, btnMPFakture.Name, btnPROFakture.Name
                             If GetUser.UserRights(gFirmaGUID).Racuni = 0 Then
@@ -226,20 +249,6 @@ Partial Public Class MainForm
                             End If
 
                     End Select
-                Next vBarItemLink
-            Next RPGroup
-        Next
-        'kraj definisanje prava pristupa stavkama menija sa tabom Sistemski
-        If GetUser.UserRights(gFirmaGUID).Sistemski = 0 Then
-            OsnovniLog.Enabled = False
-            OsnovniAdminManager.Enabled = False
-            OsnovniMojaFirma.Enabled = False
-        Else
-            OsnovniLog.Enabled = True
-            OsnovniAdminManager.Enabled = True
-            OsnovniMojaFirma.Enabled = True
-        End If
-
     End Sub
     ''' <summary>
     ''' Shows or hides ribbon pages by the licensed modules and the user's menu rights in company
