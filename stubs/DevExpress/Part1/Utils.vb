@@ -254,8 +254,9 @@ Namespace DevExpress.Utils
         [SuperTip]
     End Enum
 
-    Public Class ToolTipLocation
-    End Class
+    Public Enum ToolTipLocation
+        [Default]
+    End Enum
 
     ' Shows tool tips of the controls it is given, like a Windows Forms ToolTip.
     Public Class ToolTipController
