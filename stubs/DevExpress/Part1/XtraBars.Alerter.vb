@@ -40,7 +40,6 @@ Namespace DevExpress.XtraBars.Alerter
     End Class
 
     Public Enum AlertFormDisplaySpeed
-        [Moderate]
         [Fast]
     End Enum
 

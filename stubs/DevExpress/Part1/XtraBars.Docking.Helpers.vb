@@ -2,7 +2,6 @@
 Namespace DevExpress.XtraBars.Docking.Helpers
 
     Public Enum HidePanelsImmediatelyMode
-        [Never]
         [ByMouse]
     End Enum
 

@@ -29,7 +29,6 @@ Namespace DevExpress.XtraBars.Docking
     End Enum
 
     Public Enum DockingStyle
-        [Float]
         [Right]
         [Bottom]
         [Left]
@@ -98,7 +97,6 @@ Namespace DevExpress.XtraBars.Docking
                     Case DockingStyle.Right : MyBase.Dock = DockStyle.Right
                     Case DockingStyle.Top : MyBase.Dock = DockStyle.Top
                     Case DockingStyle.Bottom : MyBase.Dock = DockStyle.Bottom
-                    Case Else : MyBase.Dock = DockStyle.None
                 End Select
             End Set
         End Property

@@ -5,17 +5,14 @@ Imports DevExpress.Utils
 Namespace DevExpress.XtraBars.Ribbon
 
     Public Enum RibbonPageGroupState
-        [Auto]
         [Expanded]
     End Enum
 
     Public Enum RibbonQuickAccessToolbarLocation
-        [Default]
         [Hidden]
     End Enum
 
     Public Enum ShowPageHeadersMode
-        [Default]
         [Show]
     End Enum
 

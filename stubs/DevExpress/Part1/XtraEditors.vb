@@ -20,7 +20,6 @@ Namespace DevExpress.XtraEditors
     End Enum
 
     Public Enum ImageLocation
-        [Default]
         [MiddleCenter]
         [MiddleLeft]
         [TopCenter]

@@ -2,7 +2,6 @@
 Namespace DevExpress.XtraLayout.Utils
 
     Public Enum LayoutType
-        [Vertical]
         [Horizontal]
     End Enum
 

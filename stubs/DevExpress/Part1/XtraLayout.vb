@@ -6,13 +6,11 @@ Imports DevExpress.XtraLayout.Utils
 Namespace DevExpress.XtraLayout
 
     Public Enum SizeConstraintsType
-        [Default]
         [Custom]
         [SupportHorzAlignment]
     End Enum
 
     Public Enum TextAlignModeItem
-        [UseParentOptions]
         [CustomSize]
     End Enum
 

@@ -40,7 +40,6 @@ Namespace DevExpress.XtraNavBar
     End Class
 
     Public Enum NavBarGroupStyle
-        [Default]
         [LargeIconsText]
     End Enum
 

@@ -4,17 +4,14 @@ Imports DevExpress.Utils
 Namespace DevExpress.XtraTab
 
     Public Enum TabButtonShowMode
-        [Default]
         [Always]
     End Enum
 
     Public Enum TabHeaderLocation
-        [Top]
         [Left]
     End Enum
 
     Public Enum TabOrientation
-        [Default]
         [Horizontal]
     End Enum
 
