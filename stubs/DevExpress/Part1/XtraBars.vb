@@ -491,7 +491,7 @@ Namespace DevExpress.XtraBars
         Inherits Component
         Implements ISupportInitialize
 
-        Public Sub New()
+        Friend Sub New()
             Items = New BarItemCollection(Me)
         End Sub
 
@@ -548,7 +548,7 @@ Namespace DevExpress.XtraBars
         Inherits Component
         Implements ISupportInitialize
 
-        Public Sub New()
+        Private Sub New()
             ItemLinks = New BarItemLinkCollection
             LinksPersistInfo = New LinksInfo(ItemLinks)
         End Sub

@@ -20,6 +20,7 @@ Namespace DevExpress.XtraLayout
 
         Private _visibility As LayoutVisibility = LayoutVisibility.Always
         Friend Owner As LayoutControl
+        Friend CaptionLabel As Label
 
         Public Sub New()
             AppearanceItemCaption = New AppearanceObject
@@ -41,7 +42,11 @@ Namespace DevExpress.XtraLayout
             End Get
             Set(value As String)
                 _text = If(value, "")
-                If Owner IsNot Nothing Then Owner.Arrange()
+                If CaptionLabel IsNot Nothing AndAlso Not CaptionLabel.IsDisposed AndAlso _text <> "" Then
+                    CaptionLabel.Text = _text
+                ElseIf Owner IsNot Nothing Then
+                    Owner.Arrange()
+                End If
             End Set
         End Property
 
@@ -97,8 +102,6 @@ Namespace DevExpress.XtraLayout
     ' A control with its caption.
     Public Class LayoutControlItem
         Inherits BaseLayoutItem
-
-        Friend CaptionLabel As Label
 
         Public Event Click As EventHandler
         Public Event DoubleClick As EventHandler
