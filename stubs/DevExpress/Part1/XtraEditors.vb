@@ -810,10 +810,6 @@ Namespace DevExpress.XtraEditors
     Public Class CalcEdit
         Inherits TextEdit
 
-        Public Sub New()
-            TextAlign = HorizontalAlignment.Right
-        End Sub
-
         Friend Overrides Function CreateProperties() As RepositoryItemTextEdit
             Return New RepositoryItemCalcEdit
         End Function
@@ -874,10 +870,6 @@ Namespace DevExpress.XtraEditors
 
     Public Class SpinEdit
         Inherits TextEdit
-
-        Public Sub New()
-            TextAlign = HorizontalAlignment.Right
-        End Sub
 
         Friend Overrides Function CreateProperties() As RepositoryItemTextEdit
             Return New RepositoryItemSpinEdit
@@ -1156,10 +1148,6 @@ Namespace DevExpress.XtraEditors
     Public Class ColorEdit
         Inherits TextEdit
 
-        Public Sub New()
-            [ReadOnly] = True
-        End Sub
-
         Friend Overrides Function CreateProperties() As RepositoryItemTextEdit
             Return New RepositoryItemColorEdit
         End Function
@@ -1192,10 +1180,6 @@ Namespace DevExpress.XtraEditors
             End Using
         End Sub
 
-        Friend Overrides Sub PropertiesChanged()
-            MyBase.PropertiesChanged()
-            [ReadOnly] = True
-        End Sub
     End Class
 
     ' ---------------------------------------------------------------- drop-down editors
