@@ -190,54 +190,44 @@ Namespace DevExpress.Utils
         Public ReadOnly Property Key As Keys
     End Class
 
+    ' Images by index, with the names the designer gives them.
     Public Class ImageCollection
         Inherits Component
         Implements ISupportInitialize
-
-        Private ReadOnly _list As New ImageList()
 
         Public Sub New(container As IContainer)
             If container IsNot Nothing Then container.Add(Me)
         End Sub
 
-        Public ReadOnly Property Images As ImageList.ImageCollection
-            Get
-                Return _list.Images
-            End Get
-        End Property
-
+        Public ReadOnly Property Images As New ImageCollectionImages
         Public Property ImageSize As Size
-            Get
-                Return _list.ImageSize
-            End Get
-            Set(value As Size)
-                _list.ImageSize = value
-            End Set
-        End Property
-
         Public Property ImageStream As ImageCollectionStreamer
 
         Public Sub InsertGalleryImage(name As String, path As String, image As Image, index As Integer)
             If image Is Nothing Then Return
-            If index < 0 OrElse index > _list.Images.Count Then index = _list.Images.Count
-            If index = _list.Images.Count Then
-                _list.Images.Add(name, image)
-            Else
-                Dim all As New List(Of Image)
-                For i = 0 To _list.Images.Count - 1
-                    all.Add(_list.Images(i))
-                Next
-                all.Insert(index, image)
-                _list.Images.Clear()
-                _list.Images.AddRange(all.ToArray())
-                _list.Images.SetKeyName(index, name)
-            End If
+            Images.Insert(index, name, image)
         End Sub
 
         Private Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 
         Private Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+    Public Class ImageCollectionImages
+        Private ReadOnly _images As New List(Of Image)
+        Private ReadOnly _names As New Dictionary(Of Integer, String)
+
+        ' Names an image; the name is kept for the index even while the image is not (yet) there.
+        Public Sub SetKeyName(index As Integer, name As String)
+            _names(index) = name
+        End Sub
+
+        Friend Sub Insert(index As Integer, name As String, image As Image)
+            index = Math.Max(0, Math.Min(index, _images.Count))
+            _images.Insert(index, image)
+            _names(index) = name
         End Sub
     End Class
 

@@ -256,10 +256,15 @@ Namespace DevExpress.XtraLayout
         End Sub
 
         Private Sub RestoreLayout(x As XElement)
-            Dim items = AllItems(_root).Where(Function(i) Not String.IsNullOrEmpty(i.Name)).ToDictionary(Function(i) i.Name)
+            Dim items As New Dictionary(Of String, BaseLayoutItem)
+            For Each i In AllItems(_root)
+                If Not String.IsNullOrEmpty(i.Name) AndAlso Not items.ContainsKey(i.Name) Then items.Add(i.Name, i)
+            Next
+            ' A layout saved by other means has no such items and changes nothing.
             For Each e In x.Elements("Item")
                 Dim i As BaseLayoutItem = Nothing
-                If items.TryGetValue(CStr(e.Attribute("Name")), i) Then i.Visibility = CType([Enum].Parse(GetType(LayoutVisibility), CStr(e.Attribute("Visibility"))), LayoutVisibility)
+                Dim v As LayoutVisibility
+                If items.TryGetValue(If(CStr(e.Attribute("Name")), ""), i) AndAlso [Enum].TryParse(CStr(e.Attribute("Visibility")), v) Then i.Visibility = v
             Next
         End Sub
 
