@@ -1,0 +1,131 @@
+''' <summary>
+''' Vrste naloga: lista iz cache-a (classVrsteNaloga.cacheVrsteNaloga), novi/izmjena i brisanje kroz
+''' classVrsteNaloga (CloudSifrarnici Snimi_VrsteNaloga, Brisi_VrsteNaloga).
+''' </summary>
+Public Class VrsteNalogaForm
+
+    Friend Posiljalac As String = ""
+    Public Property PosiljalacVrijednost As String = ""
+
+    Private dvLista As DataView
+    Private dtUredi As DataTable
+    Private isNovi As Boolean
+
+    Private Function Cache() As DataTable
+        Return classVrsteNaloga.cacheVrsteNaloga
+    End Function
+
+    Private Function JeBirac() As Boolean
+        Return False
+    End Function
+
+    Private Sub VrsteNalogaForm_Load(sender As Object, e As EventArgs) Handles Me.Load
+        btnIzlaz.Text = LR(15, 0)
+        GVUredi.OptionsBehavior.Editable = True
+        btnIzaberi.Visible = JeBirac()
+        PopulateGrid()
+        If JeBirac() Then txtTrazi.Text = OcistiPrenos(PosiljalacVrijednost)
+    End Sub
+
+    Friend Sub PopulateGrid()
+        dvLista = New DataView(Cache())
+        GCLista.DataSource = dvLista
+        Filtriraj()
+    End Sub
+
+    Private Sub Filtriraj()
+        If dvLista Is Nothing OrElse Not Cache().Columns.Contains("VN") OrElse Not Cache().Columns.Contains("VN_NAZIV") Then Exit Sub
+        Dim tekst As String = NullToPrazno(txtTrazi.Text).TrimStart("-"c).Replace("'", "''")
+        If tekst = "" Then
+            dvLista.RowFilter = ""
+        ElseIf NullToPrazno(txtTrazi.Text).StartsWith("-") OrElse False Then
+            dvLista.RowFilter = "VN_NAZIV LIKE '%" & tekst & "%'"
+        Else
+            dvLista.RowFilter = "Convert(VN, 'System.String') LIKE '" & tekst & "%'"
+        End If
+    End Sub
+
+    Private Sub txtTrazi_EditValueChanged(sender As Object, e As EventArgs) Handles txtTrazi.EditValueChanged
+        Filtriraj()
+    End Sub
+
+    Private Sub btnNovi_Click(sender As Object, e As EventArgs) Handles btnNovi.Click
+        dtUredi = Cache().Clone
+        dtUredi.PrimaryKey = Nothing
+        For Each c As DataColumn In dtUredi.Columns
+            c.ReadOnly = False
+            c.AutoIncrement = False
+        Next
+        dtUredi.Rows.Add(dtUredi.NewRow)
+        GCUredi.DataSource = dtUredi
+        isNovi = True
+    End Sub
+
+    Private Sub btnIzmjeni_Click(sender As Object, e As EventArgs) Handles btnIzmjeni.Click
+        Dim red As DataRow = GVLista.GetFocusedDataRow
+        If red Is Nothing Then Exit Sub
+        dtUredi = Cache().Clone
+        dtUredi.PrimaryKey = Nothing
+        dtUredi.ImportRow(red)
+        GCUredi.DataSource = dtUredi
+        isNovi = False
+    End Sub
+
+    ''' <summary>Saves the row being edited: as a new row of the cache, or over the row it was taken from.</summary>
+    Friend Function Snimi() As Boolean
+        If dtUredi Is Nothing OrElse dtUredi.Rows.Count = 0 Then Return False
+        Dim izvor As DataRow = dtUredi.Rows(0)
+        Dim red As DataRow
+        If isNovi Then
+            red = Cache().NewRow
+        Else
+            red = Nothing
+            For Each r As DataRow In Cache().Rows
+                If Object.Equals(r("VN"), izvor("VN")) OrElse NullToPrazno(r("VN")) = NullToPrazno(izvor("VN")) Then red = r : Exit For
+            Next
+            If red Is Nothing Then Return False
+        End If
+        For Each c As DataColumn In dtUredi.Columns
+            If Not IsDBNull(izvor(c)) OrElse Cache().Columns(c.ColumnName).AllowDBNull Then red(c.ColumnName) = izvor(c)
+        Next
+        classVrsteNaloga.Snimi(isNovi, red)
+        dtUredi = Nothing
+        GCUredi.DataSource = Nothing
+        isNovi = False
+        Return True
+    End Function
+
+    Private Sub btnSnimi_Click(sender As Object, e As EventArgs) Handles btnSnimi.Click
+        If Snimi() Then Sviraj("SNIMI")
+    End Sub
+
+    Private Sub btnBrisi_Click(sender As Object, e As EventArgs) Handles btnBrisi.Click
+        Dim red As DataRow = GVLista.GetFocusedDataRow
+        If red Is Nothing Then Exit Sub
+        ShowYesNo(LR(2362, -1) & " " & NullToPrazno(red("VN")) & " - " & NullToPrazno(red("VN_NAZIV")), "", LR(21, -1), False)
+        If gYesNo <> 1 Then Exit Sub
+        Dim poruka As String = classVrsteNaloga.Brisi(NullToPrazno(red("VN")))
+        If Not String.IsNullOrWhiteSpace(poruka) Then WarningMessage(poruka)
+    End Sub
+
+    ''' <summary>Hands the focused row to the caller's callback (picker).</summary>
+    Friend Sub Prenesi()
+        Dim red As DataRow = GVLista.GetFocusedDataRow
+        If red Is Nothing Then Exit Sub
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
+    End Sub
+
+    Private Sub btnIzaberi_Click(sender As Object, e As EventArgs) Handles btnIzaberi.Click
+        Prenesi()
+    End Sub
+
+    Private Sub GVLista_RowClick(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowClickEventArgs) Handles GVLista.RowClick
+        If e.Button = MouseButtons.Left AndAlso e.Clicks >= 2 AndAlso e.RowHandle >= 0 AndAlso JeBirac() Then Prenesi()
+    End Sub
+
+    Private Sub btnIzlaz_Click(sender As Object, e As EventArgs) Handles btnIzlaz.Click
+        Sviraj("OTKAZ")
+        Close()
+    End Sub
+
+End Class
