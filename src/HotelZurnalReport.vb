@@ -1,0 +1,62 @@
+Imports DevExpress.XtraReports.UI
+
+''' <summary>
+''' Zurnal hotelskog objekta gHotel_ObjekatID za dan: Zurnal_Print za Datum i izvor (SourceID -1 cijeli
+''' zurnal, 0 boravci, 1 maloprodaja, 2 Extra, 3 blagajna; HotelZurnalForm.PrintajZurnal). Kolone
+''' izvjestaja su kolone tabele koju servis vrati.
+''' </summary>
+Public Class HotelZurnalReport
+
+    Sub New(ByVal Datum As Date, ByVal Source As Integer)
+        InitializeComponent()
+        DataBase(Datum, Source)
+        Resursi()
+        txtPodnaslov.Text = gHotel_ObjekatNaziv & " - " & Datum.ToShortDateString
+    End Sub
+
+    Private Sub DataBase(ByVal Datum As Date, ByVal Source As Integer)
+        Dim ds As DataSet = Nothing
+        Dim bl As New LineWin.CloudHotel.CloudHotelClient
+        bl.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        bl.ClientCredentials.UserName.Password = gAutoLoginPassword
+        bl.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudHotel"))
+        Dim sMessage As String = ""
+        Try
+            ds = bl.Zurnal_Print(gFirmaGUID, Datum, gHotel_ObjekatID, Source, sMessage)
+            bl.Close()
+        Catch ex As Exception
+            GlobalServiceMessage("HotelZurnalReport-DataBase", ex.ToString)
+            Exit Sub
+        End Try
+        If sMessage <> "" Then WarningMessage(sMessage)
+        If ds Is Nothing OrElse ds.Tables.Count = 0 Then Exit Sub
+        Kolone(ds.Tables(0))
+        Me.DataSource = ds
+        Me.DataMember = ds.Tables(0).TableName
+    End Sub
+
+    ''' <summary>One header cell and one bound detail cell per column of the table.</summary>
+    Private Sub Kolone(ByVal dt As DataTable)
+        Dim hRow As New XRTableRow
+        Dim dRow As New XRTableRow
+        For Each c As DataColumn In dt.Columns
+            hRow.Cells.Add(New XRTableCell With {.Text = c.ColumnName})
+            Dim cell As New XRTableCell
+            cell.DataBindings.Add(New XRBinding("Text", Nothing, dt.TableName & "." & c.ColumnName))
+            dRow.Cells.Add(cell)
+        Next
+        tblHeader.Rows.Add(hRow)
+        tblDetail.Rows.Add(dRow)
+    End Sub
+
+    Private Sub Resursi()
+        txtFirma.Text = GetFirma.FirmaIme
+        txtTitle.Text = "Zurnal"
+        txtCopyRight.Text = My.Application.Info.Copyright
+        If GetFirma.DatumNaDokumentima = True Then
+            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now()
+        Else
+            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        End If
+    End Sub
+End Class
