@@ -88,9 +88,13 @@ Public Class POSFormUpitna
     Private Sub Pumpe(ByVal Totali As Boolean)
         dtPumpe.Rows.Clear()
         Dim p As New classPumpePOS(Me, "posformupitna")
-        Dim t As New Threading.Thread(Sub()
-                                          If Totali Then p.OsvjeziTotale(1) Else p.OsvjeziSonde()
-                                      End Sub)
+        Dim t As New Threading.Thread(New Threading.ThreadStart(Sub()
+                                                                    If Totali Then
+                                                                        p.OsvjeziTotale(1)
+                                                                    Else
+                                                                        p.OsvjeziSonde()
+                                                                    End If
+                                                                End Sub))
         t.Name = If(Totali, "Totali", "Sonde")
         t.IsBackground = True
         t.Start()
