@@ -8,7 +8,7 @@ Imports System.ServiceModel
 ''' group, brand, ...), and the selection lists of the policy wizards, each with a MyFlag column
 ''' the wizard ticks.
 ''' </summary>
-Public Class classPolitike
+Partial Public Class classPolitike
 
     Public Shared cachePolitike As New DataTable, cachePolitike_Constructed As Boolean = False, cachePolitike_Datum As Date, cachePolitike_Tip As Integer = 0
 
