@@ -72,6 +72,17 @@ Public Class ClassTests
         sel.ClearSelection()
         Assert.Equal(0, sel.SelectedCount)
     End Sub
+    <Fact>
+    Public Sub YearRowFilterKeepsOnlyThatYearsDates()
+        Dim dt As New DataTable("tblGKMaster")
+        dt.Columns.Add("GKM_DATNALOG", GetType(Date))
+        dt.Rows.Add(New Date(2023, 12, 31))
+        dt.Rows.Add(New Date(2024, 1, 1))
+        dt.Rows.Add(New Date(2024, 12, 31, 23, 0, 0))
+        dt.Rows.Add(New Date(2025, 1, 1))
+        Assert.Equal(2, dt.Select(RowFilterGodina("GKM_DATNALOG", 2024)).Length)
+    End Sub
+
 #If ISSUE8_CLASSES Then
     ' These need classes that are still on src/NotYetBuilt.props (they wait for the modules and the
     ' DevExpress stand-in); define ISSUE8_CLASSES once classSklad and classPartneri are in the
