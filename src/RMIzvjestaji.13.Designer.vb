@@ -1725,659 +1725,6 @@ Partial Public Class RMIzvjestaji
         End Property
     End Class
 
-    Partial Public Class eKUFDataTable
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property AColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnA
-            End Get
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property BColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnB
-            End Get
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property CColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnC
-            End Get
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property DColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnD
-            End Get
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property EColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnE
-            End Get
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property FColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnF
-            End Get
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property GColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnG
-            End Get
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property HColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnH
-            End Get
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property IColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnI
-            End Get
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property JColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnJ
-            End Get
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property KColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnK
-            End Get
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property LColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnL
-            End Get
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property MColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnM
-            End Get
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property NColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnN
-            End Get
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property OColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnO
-            End Get
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property PColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnP
-            End Get
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property QColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnQ
-            End Get
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property RColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnR
-            End Get
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property GRUPAColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnGRUPA
-            End Get
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Sub InitVars()
-            Me.columnA = MyBase.Columns("A")
-            Me.columnB = MyBase.Columns("B")
-            Me.columnC = MyBase.Columns("C")
-            Me.columnD = MyBase.Columns("D")
-            Me.columnE = MyBase.Columns("E")
-            Me.columnF = MyBase.Columns("F")
-            Me.columnG = MyBase.Columns("G")
-            Me.columnH = MyBase.Columns("H")
-            Me.columnI = MyBase.Columns("I")
-            Me.columnJ = MyBase.Columns("J")
-            Me.columnK = MyBase.Columns("K")
-            Me.columnL = MyBase.Columns("L")
-            Me.columnM = MyBase.Columns("M")
-            Me.columnN = MyBase.Columns("N")
-            Me.columnO = MyBase.Columns("O")
-            Me.columnP = MyBase.Columns("P")
-            Me.columnQ = MyBase.Columns("Q")
-            Me.columnR = MyBase.Columns("R")
-            Me.columnGRUPA = MyBase.Columns("GRUPA")
-        End Sub
-    End Class
-
-    Public Delegate Sub eKUFRowChangeEventHandler(ByVal sender As Object, ByVal e As eKUFRowChangeEvent)
-
-    Partial Public Class eKUFRow
-        Inherits Global.System.Data.DataRow
-        Private tableeKUF As eKUFDataTable
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-            Me.tableeKUF = CType(Me.Table,eKUFDataTable)
-        End Sub
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property A() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableeKUF.AColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'A' in table 'eKUF' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableeKUF.AColumn) = value
-            End Set
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function IsANull() As Boolean
-            Return Me.IsNull(Me.tableeKUF.AColumn)
-        End Function
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub SetANull()
-            Me(Me.tableeKUF.AColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property B() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableeKUF.BColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'B' in table 'eKUF' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableeKUF.BColumn) = value
-            End Set
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function IsBNull() As Boolean
-            Return Me.IsNull(Me.tableeKUF.BColumn)
-        End Function
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub SetBNull()
-            Me(Me.tableeKUF.BColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property C() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableeKUF.CColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'C' in table 'eKUF' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableeKUF.CColumn) = value
-            End Set
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function IsCNull() As Boolean
-            Return Me.IsNull(Me.tableeKUF.CColumn)
-        End Function
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub SetCNull()
-            Me(Me.tableeKUF.CColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property D() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableeKUF.DColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'D' in table 'eKUF' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableeKUF.DColumn) = value
-            End Set
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function IsDNull() As Boolean
-            Return Me.IsNull(Me.tableeKUF.DColumn)
-        End Function
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub SetDNull()
-            Me(Me.tableeKUF.DColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property E() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableeKUF.EColumn),String)
-                Catch ex As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'E' in table 'eKUF' is DBNull.", ex)
-                End Try
-            End Get
-            Set
-                Me(Me.tableeKUF.EColumn) = value
-            End Set
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function IsENull() As Boolean
-            Return Me.IsNull(Me.tableeKUF.EColumn)
-        End Function
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub SetENull()
-            Me(Me.tableeKUF.EColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property F() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableeKUF.FColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'F' in table 'eKUF' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableeKUF.FColumn) = value
-            End Set
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function IsFNull() As Boolean
-            Return Me.IsNull(Me.tableeKUF.FColumn)
-        End Function
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub SetFNull()
-            Me(Me.tableeKUF.FColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property G() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableeKUF.GColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'G' in table 'eKUF' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableeKUF.GColumn) = value
-            End Set
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function IsGNull() As Boolean
-            Return Me.IsNull(Me.tableeKUF.GColumn)
-        End Function
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub SetGNull()
-            Me(Me.tableeKUF.GColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property H() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableeKUF.HColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'H' in table 'eKUF' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableeKUF.HColumn) = value
-            End Set
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function IsHNull() As Boolean
-            Return Me.IsNull(Me.tableeKUF.HColumn)
-        End Function
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub SetHNull()
-            Me(Me.tableeKUF.HColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property I() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableeKUF.IColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'I' in table 'eKUF' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableeKUF.IColumn) = value
-            End Set
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function IsINull() As Boolean
-            Return Me.IsNull(Me.tableeKUF.IColumn)
-        End Function
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub SetINull()
-            Me(Me.tableeKUF.IColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property J() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableeKUF.JColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'J' in table 'eKUF' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableeKUF.JColumn) = value
-            End Set
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function IsJNull() As Boolean
-            Return Me.IsNull(Me.tableeKUF.JColumn)
-        End Function
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub SetJNull()
-            Me(Me.tableeKUF.JColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property K() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableeKUF.KColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'K' in table 'eKUF' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableeKUF.KColumn) = value
-            End Set
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function IsKNull() As Boolean
-            Return Me.IsNull(Me.tableeKUF.KColumn)
-        End Function
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub SetKNull()
-            Me(Me.tableeKUF.KColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property L() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableeKUF.LColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'L' in table 'eKUF' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableeKUF.LColumn) = value
-            End Set
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function IsLNull() As Boolean
-            Return Me.IsNull(Me.tableeKUF.LColumn)
-        End Function
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub SetLNull()
-            Me(Me.tableeKUF.LColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property M() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableeKUF.MColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'M' in table 'eKUF' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableeKUF.MColumn) = value
-            End Set
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function IsMNull() As Boolean
-            Return Me.IsNull(Me.tableeKUF.MColumn)
-        End Function
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub SetMNull()
-            Me(Me.tableeKUF.MColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property N() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableeKUF.NColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'N' in table 'eKUF' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableeKUF.NColumn) = value
-            End Set
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function IsNNull() As Boolean
-            Return Me.IsNull(Me.tableeKUF.NColumn)
-        End Function
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub SetNNull()
-            Me(Me.tableeKUF.NColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property O() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableeKUF.OColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'O' in table 'eKUF' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableeKUF.OColumn) = value
-            End Set
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function IsONull() As Boolean
-            Return Me.IsNull(Me.tableeKUF.OColumn)
-        End Function
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub SetONull()
-            Me(Me.tableeKUF.OColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property P() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableeKUF.PColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'P' in table 'eKUF' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableeKUF.PColumn) = value
-            End Set
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function IsPNull() As Boolean
-            Return Me.IsNull(Me.tableeKUF.PColumn)
-        End Function
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub SetPNull()
-            Me(Me.tableeKUF.PColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property Q() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableeKUF.QColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Q' in table 'eKUF' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableeKUF.QColumn) = value
-            End Set
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function IsQNull() As Boolean
-            Return Me.IsNull(Me.tableeKUF.QColumn)
-        End Function
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub SetQNull()
-            Me(Me.tableeKUF.QColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property R() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableeKUF.RColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'R' in table 'eKUF' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableeKUF.RColumn) = value
-            End Set
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function IsRNull() As Boolean
-            Return Me.IsNull(Me.tableeKUF.RColumn)
-        End Function
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub SetRNull()
-            Me(Me.tableeKUF.RColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property GRUPA() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableeKUF.GRUPAColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'GRUPA' in table 'eKUF' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableeKUF.GRUPAColumn) = value
-            End Set
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function IsGRUPANull() As Boolean
-            Return Me.IsNull(Me.tableeKUF.GRUPAColumn)
-        End Function
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub SetGRUPANull()
-            Me(Me.tableeKUF.GRUPAColumn) = Global.System.Convert.DBNull
-        End Sub
-    End Class
-
-    Public Class eKUFRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As eKUFRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As eKUFRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As eKUFRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-
     Public Delegate Sub GarancijaRowChangeEventHandler(ByVal sender As Object, ByVal e As GarancijaRowChangeEvent)
 
     Partial Public Class GarancijaRow
@@ -12645,6 +11992,1779 @@ Partial Public Class RMIzvjestaji
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetOZNAKANull()
             Me(Me.tableRNServisa.OZNAKAColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+
+    Partial Public Class eKUFDataTable
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property AColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnA
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnB
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnC
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnD
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property EColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnE
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property FColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnF
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property GColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnG
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property HColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnH
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property IColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnI
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property JColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnJ
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property KColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnK
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnM
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnN
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property OColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnO
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnP
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property QColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQ
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property RColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnR
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property GRUPAColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGRUPA
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnA = MyBase.Columns("A")
+            Me.columnB = MyBase.Columns("B")
+            Me.columnC = MyBase.Columns("C")
+            Me.columnD = MyBase.Columns("D")
+            Me.columnE = MyBase.Columns("E")
+            Me.columnF = MyBase.Columns("F")
+            Me.columnG = MyBase.Columns("G")
+            Me.columnH = MyBase.Columns("H")
+            Me.columnI = MyBase.Columns("I")
+            Me.columnJ = MyBase.Columns("J")
+            Me.columnK = MyBase.Columns("K")
+            Me.columnL = MyBase.Columns("L")
+            Me.columnM = MyBase.Columns("M")
+            Me.columnN = MyBase.Columns("N")
+            Me.columnO = MyBase.Columns("O")
+            Me.columnP = MyBase.Columns("P")
+            Me.columnQ = MyBase.Columns("Q")
+            Me.columnR = MyBase.Columns("R")
+            Me.columnGRUPA = MyBase.Columns("GRUPA")
+        End Sub
+    End Class
+
+    Public Delegate Sub eKUFRowChangeEventHandler(ByVal sender As Object, ByVal e As eKUFRowChangeEvent)
+
+    Partial Public Class eKUFRow
+        Inherits Global.System.Data.DataRow
+        Private tableeKUF As eKUFDataTable
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableeKUF = CType(Me.Table,eKUFDataTable)
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property A() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableeKUF.AColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'A' in table 'eKUF' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeKUF.AColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsANull() As Boolean
+            Return Me.IsNull(Me.tableeKUF.AColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetANull()
+            Me(Me.tableeKUF.AColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property B() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableeKUF.BColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'B' in table 'eKUF' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeKUF.BColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsBNull() As Boolean
+            Return Me.IsNull(Me.tableeKUF.BColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetBNull()
+            Me(Me.tableeKUF.BColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property C() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableeKUF.CColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'C' in table 'eKUF' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeKUF.CColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsCNull() As Boolean
+            Return Me.IsNull(Me.tableeKUF.CColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetCNull()
+            Me(Me.tableeKUF.CColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property D() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableeKUF.DColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'D' in table 'eKUF' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeKUF.DColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsDNull() As Boolean
+            Return Me.IsNull(Me.tableeKUF.DColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetDNull()
+            Me(Me.tableeKUF.DColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property E() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableeKUF.EColumn),String)
+                Catch ex As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'E' in table 'eKUF' is DBNull.", ex)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeKUF.EColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsENull() As Boolean
+            Return Me.IsNull(Me.tableeKUF.EColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetENull()
+            Me(Me.tableeKUF.EColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property F() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableeKUF.FColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'F' in table 'eKUF' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeKUF.FColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsFNull() As Boolean
+            Return Me.IsNull(Me.tableeKUF.FColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetFNull()
+            Me(Me.tableeKUF.FColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property G() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableeKUF.GColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'G' in table 'eKUF' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeKUF.GColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsGNull() As Boolean
+            Return Me.IsNull(Me.tableeKUF.GColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetGNull()
+            Me(Me.tableeKUF.GColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property H() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableeKUF.HColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'H' in table 'eKUF' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeKUF.HColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsHNull() As Boolean
+            Return Me.IsNull(Me.tableeKUF.HColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetHNull()
+            Me(Me.tableeKUF.HColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property I() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableeKUF.IColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'I' in table 'eKUF' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeKUF.IColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsINull() As Boolean
+            Return Me.IsNull(Me.tableeKUF.IColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetINull()
+            Me(Me.tableeKUF.IColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property J() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableeKUF.JColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'J' in table 'eKUF' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeKUF.JColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsJNull() As Boolean
+            Return Me.IsNull(Me.tableeKUF.JColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetJNull()
+            Me(Me.tableeKUF.JColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property K() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableeKUF.KColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'K' in table 'eKUF' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeKUF.KColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsKNull() As Boolean
+            Return Me.IsNull(Me.tableeKUF.KColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetKNull()
+            Me(Me.tableeKUF.KColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property L() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableeKUF.LColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'L' in table 'eKUF' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeKUF.LColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsLNull() As Boolean
+            Return Me.IsNull(Me.tableeKUF.LColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetLNull()
+            Me(Me.tableeKUF.LColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property M() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableeKUF.MColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'M' in table 'eKUF' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeKUF.MColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsMNull() As Boolean
+            Return Me.IsNull(Me.tableeKUF.MColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetMNull()
+            Me(Me.tableeKUF.MColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property N() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableeKUF.NColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'N' in table 'eKUF' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeKUF.NColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsNNull() As Boolean
+            Return Me.IsNull(Me.tableeKUF.NColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetNNull()
+            Me(Me.tableeKUF.NColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property O() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableeKUF.OColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'O' in table 'eKUF' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeKUF.OColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsONull() As Boolean
+            Return Me.IsNull(Me.tableeKUF.OColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetONull()
+            Me(Me.tableeKUF.OColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property P() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableeKUF.PColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'P' in table 'eKUF' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeKUF.PColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPNull() As Boolean
+            Return Me.IsNull(Me.tableeKUF.PColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPNull()
+            Me(Me.tableeKUF.PColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Q() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableeKUF.QColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Q' in table 'eKUF' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeKUF.QColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsQNull() As Boolean
+            Return Me.IsNull(Me.tableeKUF.QColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetQNull()
+            Me(Me.tableeKUF.QColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property R() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableeKUF.RColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'R' in table 'eKUF' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeKUF.RColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsRNull() As Boolean
+            Return Me.IsNull(Me.tableeKUF.RColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetRNull()
+            Me(Me.tableeKUF.RColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property GRUPA() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableeKUF.GRUPAColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'GRUPA' in table 'eKUF' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeKUF.GRUPAColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsGRUPANull() As Boolean
+            Return Me.IsNull(Me.tableeKUF.GRUPAColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetGRUPANull()
+            Me(Me.tableeKUF.GRUPAColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+
+    Public Class eKUFRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As eKUFRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As eKUFRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As eKUFRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    Partial Public Class ZahjtevZaOvjeravanjeDTDataTable
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NARUCILAC_NAZIVColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNARUCILAC_NAZIV
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NARUCILAC_IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNARUCILAC_ID
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NARUCILAC_ADRESAColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNARUCILAC_ADRESA
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NARUCILAC_TELEFONColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNARUCILAC_TELEFON
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NARUCILAC_EMAILColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNARUCILAC_EMAIL
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NARUCILAC_KONTAKTColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNARUCILAC_KONTAKT
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MJERILO_NAZIVColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMJERILO_NAZIV
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MJERILO_PROIZVODJACColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMJERILO_PROIZVODJAC
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MJERILO_TIPColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMJERILO_TIP
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MJERILO_SERIJSKIColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMJERILO_SERIJSKI
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MJERILO_KLASAColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMJERILO_KLASA
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MJERILO_PODRUCJEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMJERILO_PODRUCJE
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MJERILO_MJESTOColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMJERILO_MJESTO
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MJERILO_OZNAKAColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMJERILO_OZNAKA
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NAPOMENAColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNAPOMENA
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DOKColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDOK
+            End Get
+        End Property
+    End Class
+
+    Public Delegate Sub ZahjtevZaOvjeravanjeDTRowChangeEventHandler(ByVal sender As Object, ByVal e As ZahjtevZaOvjeravanjeDTRowChangeEvent)
+
+    Partial Public Class ZahjtevZaOvjeravanjeDTRow
+        Inherits Global.System.Data.DataRow
+        Private tableZahjtevZaOvjeravanjeDT As ZahjtevZaOvjeravanjeDTDataTable
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableZahjtevZaOvjeravanjeDT = CType(Me.Table,ZahjtevZaOvjeravanjeDTDataTable)
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property NARUCILAC_NAZIV() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableZahjtevZaOvjeravanjeDT.NARUCILAC_NAZIVColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NARUCILAC_NAZIV' in table 'ZahjtevZaOvjeravanjeDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableZahjtevZaOvjeravanjeDT.NARUCILAC_NAZIVColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsNARUCILAC_NAZIVNull() As Boolean
+            Return Me.IsNull(Me.tableZahjtevZaOvjeravanjeDT.NARUCILAC_NAZIVColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetNARUCILAC_NAZIVNull()
+            Me(Me.tableZahjtevZaOvjeravanjeDT.NARUCILAC_NAZIVColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property NARUCILAC_ID() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableZahjtevZaOvjeravanjeDT.NARUCILAC_IDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NARUCILAC_ID' in table 'ZahjtevZaOvjeravanjeDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableZahjtevZaOvjeravanjeDT.NARUCILAC_IDColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsNARUCILAC_IDNull() As Boolean
+            Return Me.IsNull(Me.tableZahjtevZaOvjeravanjeDT.NARUCILAC_IDColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetNARUCILAC_IDNull()
+            Me(Me.tableZahjtevZaOvjeravanjeDT.NARUCILAC_IDColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property NARUCILAC_ADRESA() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableZahjtevZaOvjeravanjeDT.NARUCILAC_ADRESAColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NARUCILAC_ADRESA' in table 'ZahjtevZaOvjeravanjeDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableZahjtevZaOvjeravanjeDT.NARUCILAC_ADRESAColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsNARUCILAC_ADRESANull() As Boolean
+            Return Me.IsNull(Me.tableZahjtevZaOvjeravanjeDT.NARUCILAC_ADRESAColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetNARUCILAC_ADRESANull()
+            Me(Me.tableZahjtevZaOvjeravanjeDT.NARUCILAC_ADRESAColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property NARUCILAC_TELEFON() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableZahjtevZaOvjeravanjeDT.NARUCILAC_TELEFONColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NARUCILAC_TELEFON' in table 'ZahjtevZaOvjeravanjeDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableZahjtevZaOvjeravanjeDT.NARUCILAC_TELEFONColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsNARUCILAC_TELEFONNull() As Boolean
+            Return Me.IsNull(Me.tableZahjtevZaOvjeravanjeDT.NARUCILAC_TELEFONColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetNARUCILAC_TELEFONNull()
+            Me(Me.tableZahjtevZaOvjeravanjeDT.NARUCILAC_TELEFONColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property NARUCILAC_EMAIL() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableZahjtevZaOvjeravanjeDT.NARUCILAC_EMAILColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NARUCILAC_EMAIL' in table 'ZahjtevZaOvjeravanjeDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableZahjtevZaOvjeravanjeDT.NARUCILAC_EMAILColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsNARUCILAC_EMAILNull() As Boolean
+            Return Me.IsNull(Me.tableZahjtevZaOvjeravanjeDT.NARUCILAC_EMAILColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetNARUCILAC_EMAILNull()
+            Me(Me.tableZahjtevZaOvjeravanjeDT.NARUCILAC_EMAILColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property NARUCILAC_KONTAKT() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableZahjtevZaOvjeravanjeDT.NARUCILAC_KONTAKTColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NARUCILAC_KONTAKT' in table 'ZahjtevZaOvjeravanjeDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableZahjtevZaOvjeravanjeDT.NARUCILAC_KONTAKTColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsNARUCILAC_KONTAKTNull() As Boolean
+            Return Me.IsNull(Me.tableZahjtevZaOvjeravanjeDT.NARUCILAC_KONTAKTColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetNARUCILAC_KONTAKTNull()
+            Me(Me.tableZahjtevZaOvjeravanjeDT.NARUCILAC_KONTAKTColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property MJERILO_NAZIV() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableZahjtevZaOvjeravanjeDT.MJERILO_NAZIVColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MJERILO_NAZIV' in table 'ZahjtevZaOvjeravanjeDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableZahjtevZaOvjeravanjeDT.MJERILO_NAZIVColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsMJERILO_NAZIVNull() As Boolean
+            Return Me.IsNull(Me.tableZahjtevZaOvjeravanjeDT.MJERILO_NAZIVColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetMJERILO_NAZIVNull()
+            Me(Me.tableZahjtevZaOvjeravanjeDT.MJERILO_NAZIVColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property MJERILO_PROIZVODJAC() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableZahjtevZaOvjeravanjeDT.MJERILO_PROIZVODJACColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MJERILO_PROIZVODJAC' in table 'ZahjtevZaOvjeravanjeDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableZahjtevZaOvjeravanjeDT.MJERILO_PROIZVODJACColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsMJERILO_PROIZVODJACNull() As Boolean
+            Return Me.IsNull(Me.tableZahjtevZaOvjeravanjeDT.MJERILO_PROIZVODJACColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetMJERILO_PROIZVODJACNull()
+            Me(Me.tableZahjtevZaOvjeravanjeDT.MJERILO_PROIZVODJACColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property MJERILO_TIP() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableZahjtevZaOvjeravanjeDT.MJERILO_TIPColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MJERILO_TIP' in table 'ZahjtevZaOvjeravanjeDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableZahjtevZaOvjeravanjeDT.MJERILO_TIPColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsMJERILO_TIPNull() As Boolean
+            Return Me.IsNull(Me.tableZahjtevZaOvjeravanjeDT.MJERILO_TIPColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetMJERILO_TIPNull()
+            Me(Me.tableZahjtevZaOvjeravanjeDT.MJERILO_TIPColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property MJERILO_SERIJSKI() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableZahjtevZaOvjeravanjeDT.MJERILO_SERIJSKIColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MJERILO_SERIJSKI' in table 'ZahjtevZaOvjeravanjeDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableZahjtevZaOvjeravanjeDT.MJERILO_SERIJSKIColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsMJERILO_SERIJSKINull() As Boolean
+            Return Me.IsNull(Me.tableZahjtevZaOvjeravanjeDT.MJERILO_SERIJSKIColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetMJERILO_SERIJSKINull()
+            Me(Me.tableZahjtevZaOvjeravanjeDT.MJERILO_SERIJSKIColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property MJERILO_KLASA() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableZahjtevZaOvjeravanjeDT.MJERILO_KLASAColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MJERILO_KLASA' in table 'ZahjtevZaOvjeravanjeDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableZahjtevZaOvjeravanjeDT.MJERILO_KLASAColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsMJERILO_KLASANull() As Boolean
+            Return Me.IsNull(Me.tableZahjtevZaOvjeravanjeDT.MJERILO_KLASAColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetMJERILO_KLASANull()
+            Me(Me.tableZahjtevZaOvjeravanjeDT.MJERILO_KLASAColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property MJERILO_PODRUCJE() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableZahjtevZaOvjeravanjeDT.MJERILO_PODRUCJEColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MJERILO_PODRUCJE' in table 'ZahjtevZaOvjeravanjeDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableZahjtevZaOvjeravanjeDT.MJERILO_PODRUCJEColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsMJERILO_PODRUCJENull() As Boolean
+            Return Me.IsNull(Me.tableZahjtevZaOvjeravanjeDT.MJERILO_PODRUCJEColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetMJERILO_PODRUCJENull()
+            Me(Me.tableZahjtevZaOvjeravanjeDT.MJERILO_PODRUCJEColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property MJERILO_MJESTO() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableZahjtevZaOvjeravanjeDT.MJERILO_MJESTOColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MJERILO_MJESTO' in table 'ZahjtevZaOvjeravanjeDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableZahjtevZaOvjeravanjeDT.MJERILO_MJESTOColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsMJERILO_MJESTONull() As Boolean
+            Return Me.IsNull(Me.tableZahjtevZaOvjeravanjeDT.MJERILO_MJESTOColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetMJERILO_MJESTONull()
+            Me(Me.tableZahjtevZaOvjeravanjeDT.MJERILO_MJESTOColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property MJERILO_OZNAKA() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableZahjtevZaOvjeravanjeDT.MJERILO_OZNAKAColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MJERILO_OZNAKA' in table 'ZahjtevZaOvjeravanjeDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableZahjtevZaOvjeravanjeDT.MJERILO_OZNAKAColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsMJERILO_OZNAKANull() As Boolean
+            Return Me.IsNull(Me.tableZahjtevZaOvjeravanjeDT.MJERILO_OZNAKAColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetMJERILO_OZNAKANull()
+            Me(Me.tableZahjtevZaOvjeravanjeDT.MJERILO_OZNAKAColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property NAPOMENA() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableZahjtevZaOvjeravanjeDT.NAPOMENAColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NAPOMENA' in table 'ZahjtevZaOvjeravanjeDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableZahjtevZaOvjeravanjeDT.NAPOMENAColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsNAPOMENANull() As Boolean
+            Return Me.IsNull(Me.tableZahjtevZaOvjeravanjeDT.NAPOMENAColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetNAPOMENANull()
+            Me(Me.tableZahjtevZaOvjeravanjeDT.NAPOMENAColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property DOK() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableZahjtevZaOvjeravanjeDT.DOKColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DOK' in table 'ZahjtevZaOvjeravanjeDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableZahjtevZaOvjeravanjeDT.DOKColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsDOKNull() As Boolean
+            Return Me.IsNull(Me.tableZahjtevZaOvjeravanjeDT.DOKColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetDOKNull()
+            Me(Me.tableZahjtevZaOvjeravanjeDT.DOKColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property DATDOK() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableZahjtevZaOvjeravanjeDT.DATDOKColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DATDOK' in table 'ZahjtevZaOvjeravanjeDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableZahjtevZaOvjeravanjeDT.DATDOKColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsDATDOKNull() As Boolean
+            Return Me.IsNull(Me.tableZahjtevZaOvjeravanjeDT.DATDOKColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetDATDOKNull()
+            Me(Me.tableZahjtevZaOvjeravanjeDT.DATDOKColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property SERVISER() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableZahjtevZaOvjeravanjeDT.SERVISERColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SERVISER' in table 'ZahjtevZaOvjeravanjeDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableZahjtevZaOvjeravanjeDT.SERVISERColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsSERVISERNull() As Boolean
+            Return Me.IsNull(Me.tableZahjtevZaOvjeravanjeDT.SERVISERColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetSERVISERNull()
+            Me(Me.tableZahjtevZaOvjeravanjeDT.SERVISERColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property OPISKVARA() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableZahjtevZaOvjeravanjeDT.OPISKVARAColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OPISKVARA' in table 'ZahjtevZaOvjeravanjeDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableZahjtevZaOvjeravanjeDT.OPISKVARAColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsOPISKVARANull() As Boolean
+            Return Me.IsNull(Me.tableZahjtevZaOvjeravanjeDT.OPISKVARAColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetOPISKVARANull()
+            Me(Me.tableZahjtevZaOvjeravanjeDT.OPISKVARAColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property REZERVNI() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableZahjtevZaOvjeravanjeDT.REZERVNIColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'REZERVNI' in table 'ZahjtevZaOvjeravanjeDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableZahjtevZaOvjeravanjeDT.REZERVNIColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsREZERVNINull() As Boolean
+            Return Me.IsNull(Me.tableZahjtevZaOvjeravanjeDT.REZERVNIColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetREZERVNINull()
+            Me(Me.tableZahjtevZaOvjeravanjeDT.REZERVNIColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property GRUPA() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableZahjtevZaOvjeravanjeDT.GRUPAColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'GRUPA' in table 'ZahjtevZaOvjeravanjeDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableZahjtevZaOvjeravanjeDT.GRUPAColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsGRUPANull() As Boolean
+            Return Me.IsNull(Me.tableZahjtevZaOvjeravanjeDT.GRUPAColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetGRUPANull()
+            Me(Me.tableZahjtevZaOvjeravanjeDT.GRUPAColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+
+    Public Class ZahjtevZaOvjeravanjeDTRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As ZahjtevZaOvjeravanjeDTRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As ZahjtevZaOvjeravanjeDTRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As ZahjtevZaOvjeravanjeDTRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    Partial Public Class PolitikeDTDataTable
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property KATEGORIJAColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKATEGORIJA
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property GRUPAColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGRUPA
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SIFRAColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSIFRA
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NAZIVColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNAZIV
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property JMColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnJM
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property KOLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKOL
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MPCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMPC
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property POPUSTPOSColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPOPUSTPOS
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MARZAVColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMARZAV
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MPVColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMPV
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property POPUSTVColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPOPUSTV
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property POPUSTRACUNICAColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPOPUSTRACUNICA
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property POPUSTOPISColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPOPUSTOPIS
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnKATEGORIJA = MyBase.Columns("KATEGORIJA")
+            Me.columnGRUPA = MyBase.Columns("GRUPA")
+            Me.columnSIFRA = MyBase.Columns("SIFRA")
+            Me.columnNAZIV = MyBase.Columns("NAZIV")
+            Me.columnJM = MyBase.Columns("JM")
+            Me.columnKOL = MyBase.Columns("KOL")
+            Me.columnMPC = MyBase.Columns("MPC")
+            Me.columnPOPUSTPOS = MyBase.Columns("POPUSTPOS")
+            Me.columnMARZAV = MyBase.Columns("MARZAV")
+            Me.columnMPV = MyBase.Columns("MPV")
+            Me.columnPOPUSTV = MyBase.Columns("POPUSTV")
+            Me.columnPOPUSTRACUNICA = MyBase.Columns("POPUSTRACUNICA")
+            Me.columnPOPUSTOPIS = MyBase.Columns("POPUSTOPIS")
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnKATEGORIJA = New Global.System.Data.DataColumn("KATEGORIJA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKATEGORIJA)
+            Me.columnGRUPA = New Global.System.Data.DataColumn("GRUPA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGRUPA)
+            Me.columnSIFRA = New Global.System.Data.DataColumn("SIFRA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSIFRA)
+            Me.columnNAZIV = New Global.System.Data.DataColumn("NAZIV", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNAZIV)
+            Me.columnJM = New Global.System.Data.DataColumn("JM", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnJM)
+            Me.columnKOL = New Global.System.Data.DataColumn("KOL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKOL)
+            Me.columnMPC = New Global.System.Data.DataColumn("MPC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMPC)
+            Me.columnPOPUSTPOS = New Global.System.Data.DataColumn("POPUSTPOS", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPOPUSTPOS)
+            Me.columnMARZAV = New Global.System.Data.DataColumn("MARZAV", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMARZAV)
+            Me.columnMPV = New Global.System.Data.DataColumn("MPV", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMPV)
+            Me.columnPOPUSTV = New Global.System.Data.DataColumn("POPUSTV", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPOPUSTV)
+            Me.columnPOPUSTRACUNICA = New Global.System.Data.DataColumn("POPUSTRACUNICA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPOPUSTRACUNICA)
+            Me.columnPOPUSTOPIS = New Global.System.Data.DataColumn("POPUSTOPIS", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPOPUSTOPIS)
+        End Sub
+    End Class
+
+    Partial Public Class PolitikeDTRow
+        Inherits Global.System.Data.DataRow
+        Private tablePolitikeDT As PolitikeDTDataTable
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablePolitikeDT = CType(Me.Table,PolitikeDTDataTable)
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property KATEGORIJA() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePolitikeDT.KATEGORIJAColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'KATEGORIJA' in table 'PolitikeDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePolitikeDT.KATEGORIJAColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsKATEGORIJANull() As Boolean
+            Return Me.IsNull(Me.tablePolitikeDT.KATEGORIJAColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetKATEGORIJANull()
+            Me(Me.tablePolitikeDT.KATEGORIJAColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property GRUPA() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePolitikeDT.GRUPAColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'GRUPA' in table 'PolitikeDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePolitikeDT.GRUPAColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsGRUPANull() As Boolean
+            Return Me.IsNull(Me.tablePolitikeDT.GRUPAColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetGRUPANull()
+            Me(Me.tablePolitikeDT.GRUPAColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property SIFRA() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePolitikeDT.SIFRAColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SIFRA' in table 'PolitikeDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePolitikeDT.SIFRAColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsSIFRANull() As Boolean
+            Return Me.IsNull(Me.tablePolitikeDT.SIFRAColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetSIFRANull()
+            Me(Me.tablePolitikeDT.SIFRAColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property NAZIV() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePolitikeDT.NAZIVColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NAZIV' in table 'PolitikeDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePolitikeDT.NAZIVColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsNAZIVNull() As Boolean
+            Return Me.IsNull(Me.tablePolitikeDT.NAZIVColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetNAZIVNull()
+            Me(Me.tablePolitikeDT.NAZIVColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property JM() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePolitikeDT.JMColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'JM' in table 'PolitikeDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePolitikeDT.JMColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsJMNull() As Boolean
+            Return Me.IsNull(Me.tablePolitikeDT.JMColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetJMNull()
+            Me(Me.tablePolitikeDT.JMColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property KOL() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePolitikeDT.KOLColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'KOL' in table 'PolitikeDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePolitikeDT.KOLColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsKOLNull() As Boolean
+            Return Me.IsNull(Me.tablePolitikeDT.KOLColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetKOLNull()
+            Me(Me.tablePolitikeDT.KOLColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property MPC() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePolitikeDT.MPCColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MPC' in table 'PolitikeDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePolitikeDT.MPCColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsMPCNull() As Boolean
+            Return Me.IsNull(Me.tablePolitikeDT.MPCColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetMPCNull()
+            Me(Me.tablePolitikeDT.MPCColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property POPUSTPOS() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePolitikeDT.POPUSTPOSColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'POPUSTPOS' in table 'PolitikeDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePolitikeDT.POPUSTPOSColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPOPUSTPOSNull() As Boolean
+            Return Me.IsNull(Me.tablePolitikeDT.POPUSTPOSColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPOPUSTPOSNull()
+            Me(Me.tablePolitikeDT.POPUSTPOSColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property MARZAV() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePolitikeDT.MARZAVColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MARZAV' in table 'PolitikeDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePolitikeDT.MARZAVColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsMARZAVNull() As Boolean
+            Return Me.IsNull(Me.tablePolitikeDT.MARZAVColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetMARZAVNull()
+            Me(Me.tablePolitikeDT.MARZAVColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property MPV() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePolitikeDT.MPVColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MPV' in table 'PolitikeDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePolitikeDT.MPVColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsMPVNull() As Boolean
+            Return Me.IsNull(Me.tablePolitikeDT.MPVColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetMPVNull()
+            Me(Me.tablePolitikeDT.MPVColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property POPUSTV() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePolitikeDT.POPUSTVColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'POPUSTV' in table 'PolitikeDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePolitikeDT.POPUSTVColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPOPUSTVNull() As Boolean
+            Return Me.IsNull(Me.tablePolitikeDT.POPUSTVColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPOPUSTVNull()
+            Me(Me.tablePolitikeDT.POPUSTVColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property POPUSTRACUNICA() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePolitikeDT.POPUSTRACUNICAColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'POPUSTRACUNICA' in table 'PolitikeDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePolitikeDT.POPUSTRACUNICAColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPOPUSTRACUNICANull() As Boolean
+            Return Me.IsNull(Me.tablePolitikeDT.POPUSTRACUNICAColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPOPUSTRACUNICANull()
+            Me(Me.tablePolitikeDT.POPUSTRACUNICAColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property POPUSTOPIS() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePolitikeDT.POPUSTOPISColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'POPUSTOPIS' in table 'PolitikeDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePolitikeDT.POPUSTOPISColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPOPUSTOPISNull() As Boolean
+            Return Me.IsNull(Me.tablePolitikeDT.POPUSTOPISColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPOPUSTOPISNull()
+            Me(Me.tablePolitikeDT.POPUSTOPISColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
 End Class
