@@ -421,4 +421,112 @@ Partial Public Class KontaBudzetForm
             lblGodina.Text = cboGodina.EditValue
         End Sub
 	#End Region
+
+    Private Sub TEXTKontrole_GotFocus(sender As Object, e As EventArgs) _
+        Handles ceB01.GotFocus, ceB02.GotFocus, ceB03.GotFocus, ceB04.GotFocus, ceB05.GotFocus, ceB06.GotFocus,
+            ceB07.GotFocus, ceB08.GotFocus, ceB09.GotFocus, ceB10.GotFocus, ceB11.GotFocus, ceB12.GotFocus,
+            ceR01.GotFocus, ceR02.GotFocus, ceR03.GotFocus, ceR04.GotFocus, ceR05.GotFocus, ceR06.GotFocus,
+            ceR07.GotFocus, ceR08.GotFocus, ceR09.GotFocus, ceR10.GotFocus, ceR11.GotFocus, ceR12.GotFocus
+        ' Selecting all on focus means typing replaces the old value.
+        sender.SelectAll()
+    End Sub
+
+    Private Sub ceIznosi_LostFocus(sender As Object, e As EventArgs) _
+        Handles ceB01.LostFocus, ceB02.LostFocus, ceB03.LostFocus, ceB04.LostFocus, ceB05.LostFocus, ceB06.LostFocus,
+            ceB07.LostFocus, ceB08.LostFocus, ceB09.LostFocus, ceB10.LostFocus, ceB11.LostFocus, ceB12.LostFocus,
+            ceR01.LostFocus, ceR02.LostFocus, ceR03.LostFocus, ceR04.LostFocus, ceR05.LostFocus, ceR06.LostFocus,
+            ceR07.LostFocus, ceR08.LostFocus, ceR09.LostFocus, ceR10.LostFocus, ceR11.LostFocus, ceR12.LostFocus
+        ' The month and year totals follow each changed amount.
+        Racunaj()
+    End Sub
+
+    Private Sub GView_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles GView.KeyDown
+        Select Case e.KeyCode
+            Case Keys.Enter
+                Izmjeni()
+            Case Keys.Delete
+                Brisi()
+        End Select
+    End Sub
+
+    Private Sub GView_RowClick(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowClickEventArgs) Handles GView.RowClick
+        If e.Button = Windows.Forms.MouseButtons.Left And e.Clicks >= 2 Then
+            ' Negative row handles are not data rows, such as group rows, so a double-click on them does nothing.
+            If e.RowHandle < 0 Then Exit Sub
+            Izmjeni()
+        End If
+    End Sub
+
+    Private Sub GView_RowCountChanged(sender As Object, e As EventArgs) Handles GView.RowCountChanged
+        ButtonsEnabled()
+    End Sub
+
+    Private Sub txtKonto_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles txtKonto.Validating
+        Dim txt As DevExpress.XtraEditors.TextEdit = CType(sender, DevExpress.XtraEditors.TextEdit)
+        If txt.Text <> "" Then
+            Dim cKonta As New classKonta(txt.Text)
+            ' An empty name means the account was not found, so the chart of accounts opens with the typed text.
+            If cKonta.NazivKonta <> "" Then
+                lbnKonto.Text = cKonta.NazivKonta
+            Else
+                Dim f As New KontniPlanForm()
+                f.SetKontaCallBack = AddressOf KontoCallback
+                ' A leading "-" makes the chart of accounts search by name instead of by code.
+                If txt.Text.StartsWith("-") = True Then
+                    f.VrstaPoziva = VrstaPozivaEnum.Naziv
+                Else
+                    f.VrstaPoziva = VrstaPozivaEnum.Sifra
+                End If
+                f.PosiljalacVrijednost = txt.Text
+                If f.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then
+                    txt.Text = ""
+                    lbnKonto.Text = ""
+                    e.Cancel = True
+                End If
+                f.Close()
+            End If
+            cKonta.Dispose()
+        Else
+            lbnKonto.Text = ""
+        End If
+    End Sub
+
+    Private Sub KontoCallback(ByVal konto As String, ByVal naziv As String, ByVal naziv2 As String, ByVal tipKonta As String)
+        txtKonto.Text = konto
+        lbnKonto.Text = naziv
+    End Sub
+
+    Private Sub txtObrJed_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles txtObrJed.Validating
+        Dim ctl As DevExpress.XtraEditors.TextEdit = CType(sender, DevExpress.XtraEditors.TextEdit)
+        Dim DT As DataRow
+        If Not ctl.Text = "" Then
+            DT = classObrJed.GetObrJed(ctl.Text)
+            ' An empty name means the unit was not found, and the picker opens with the typed text.
+            If DT("OJ_NAZIV") <> "" Then
+                lbnObrJed.Text = DT("OJ_NAZIV")
+            Else
+                Dim cObrJed = New ObrJedForm
+                cObrJed.SetObrJedCallBack = New SetObrJedDelegat(AddressOf Me.ObrJedCallBack)
+                If ctl.Text.StartsWith("-") Then
+                    cObrJed.VrstaPoziva = VrstaPozivaEnum.Naziv
+                Else
+                    cObrJed.VrstaPoziva = VrstaPozivaEnum.Sifra
+                End If
+                cObrJed.PosiljalacVrijednost = ctl.Text
+                If cObrJed.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then
+                    ctl.Text = ""
+                    lbnObrJed.Text = ""
+                    e.Cancel = True
+                End If
+                cObrJed.Close()
+            End If
+        Else
+            lbnObrJed.Text = ""
+        End If
+    End Sub
+
+    Private Sub ObrJedCallBack(ByVal id As String, ByVal naziv As String)
+        txtObrJed.Text = id
+        lbnObrJed.Text = naziv
+    End Sub
 End Class

@@ -475,4 +475,78 @@ Partial Public Class ObracunPlataForm
         clZag.Dispose()
     End Sub
 
+    Private Sub TEXTKontrole_GotFocus(sender As Object, e As EventArgs) _
+        Handles txtObavezaDJE.GotFocus, txtObavezaInvalidi.GotFocus, txtObavezaKomore.GotFocus, txtObavezaKomore2.GotFocus,
+            txtObavezaNEPOG.GotFocus, txtObavezaNETO.GotFocus, txtObavezaNEZ.GotFocus, txtObavezaOBUST.GotFocus,
+            txtObavezaPIO.GotFocus, txtObavezaPOREZ.GotFocus, txtObavezaVODA.GotFocus, txtObavezaZDR.GotFocus,
+            txtPLZ_GODINA.GotFocus, txtTrosakDJE.GotFocus, txtTrosakInvalidi.GotFocus, txtTrosakKomore.GotFocus,
+            txtTrosakKomore2.GotFocus, txtTrosakNEPOG.GotFocus, txtTrosakNETO.GotFocus, txtTrosakNEZF.GotFocus,
+            txtTrosakNEZR.GotFocus, txtTrosakPIOF.GotFocus, txtTrosakPIOR.GotFocus, txtTrosakPOREZ.GotFocus,
+            txtTrosakVODA.GotFocus, txtTrosakZDRF.GotFocus, txtTrosakZDRR.GotFocus
+        ' Selecting all on focus means typing replaces the old value.
+        sender.SelectAll()
+    End Sub
+
+    Private Sub txtKonta_LostFocus(sender As Object, e As EventArgs) _
+        Handles txtObavezaDJE.LostFocus, txtObavezaInvalidi.LostFocus, txtObavezaKomore.LostFocus, txtObavezaKomore2.LostFocus,
+            txtObavezaNEPOG.LostFocus, txtObavezaNETO.LostFocus, txtObavezaNEZ.LostFocus, txtObavezaOBUST.LostFocus,
+            txtObavezaPIO.LostFocus, txtObavezaPOREZ.LostFocus, txtObavezaVODA.LostFocus, txtObavezaZDR.LostFocus,
+            txtTrosakDJE.LostFocus, txtTrosakInvalidi.LostFocus, txtTrosakKomore.LostFocus, txtTrosakKomore2.LostFocus,
+            txtTrosakNEPOG.LostFocus, txtTrosakNETO.LostFocus, txtTrosakNEZF.LostFocus, txtTrosakNEZR.LostFocus,
+            txtTrosakPIOF.LostFocus, txtTrosakPIOR.LostFocus, txtTrosakPOREZ.LostFocus, txtTrosakVODA.LostFocus,
+            txtTrosakZDRF.LostFocus, txtTrosakZDRR.LostFocus
+        Dim txt As DevExpress.XtraEditors.TextEdit = CType(sender, DevExpress.XtraEditors.TextEdit)
+        If txt.Text = "" Then
+            txt.ToolTip = String.Empty
+            Exit Sub
+        End If
+        cKonto = New classKonta(txt.Text)
+        ' An empty name means the account was not found, so the chart of accounts opens with the typed
+        ' text; KontoCallback fills the field held in trenutniTXT.
+        If cKonto.NazivKonta <> "" Then
+            txt.ToolTip = cKonto.NazivKonta
+        Else
+            Dim f As New KontniPlanForm()
+            trenutniTXT = txt
+            f.SetKontaCallBack = AddressOf KontoCallback
+            ' A leading "-" makes the chart of accounts search by name instead of by code.
+            If txt.Text.StartsWith("-") Then
+                f.VrstaPoziva = VrstaPozivaEnum.Naziv
+            Else
+                f.VrstaPoziva = VrstaPozivaEnum.Sifra
+            End If
+            f.PosiljalacVrijednost = txt.Text
+            If f.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then
+                txt.Text = ""
+                txt.ToolTip = String.Empty
+            End If
+            f.Close()
+        End If
+        cKonto.Dispose()
+    End Sub
+
+    Private Sub KontoCallback(ByVal konto As String, ByVal naziv As String, ByVal naziv2 As String, ByVal tipKonta As String)
+        trenutniTXT.Text = konto
+        trenutniTXT.ToolTip = naziv
+    End Sub
+
+    Private Sub gcObracuni_DoubleClick(sender As Object, e As EventArgs) Handles gcObracuni.DoubleClick
+        IzmjeniZaglavlje()
+    End Sub
+
+    Private Sub GVObracuni_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles GVObracuni.KeyDown
+        If e.KeyCode = Keys.Enter Then IzmjeniZaglavlje()
+    End Sub
+
+    Private Sub GCSta_DoubleClick(sender As Object, e As EventArgs) Handles GCSta.DoubleClick
+        IzmjeniStavku()
+    End Sub
+
+    Private Sub GVSta_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles GVSta.KeyDown
+        If e.KeyCode = Keys.Enter Then IzmjeniStavku()
+    End Sub
+
+    Private Sub cm_print_Click(sender As Object, e As EventArgs) Handles cm_print.Click
+        PRINTAJ()
+    End Sub
 End Class

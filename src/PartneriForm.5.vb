@@ -463,4 +463,27 @@ Partial Public Class PartneriForm
         ceLatitude.EditValue = DoubleFormat(lat, 8)
         ceLongitude.EditValue = DoubleFormat(lon, 8)
     End Sub
+
+    Private Sub ceKontrole_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) _
+        Handles CEVlasnik.KeyPress, ceAktivno.KeyPress, ceUPDVSistemu.KeyPress, ceZabraniFakturisanje.KeyPress
+        ' Enter on the check box moves focus to the next control instead of being handled by the box.
+        If Asc(e.KeyChar) = 13 Then
+            SendKeys.Send("{tab}")
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub GView_RowCountChanged(sender As Object, e As EventArgs) Handles GView.RowCountChanged
+        ButtonsEnabled()
+    End Sub
+
+    Private Sub btnPromjenaSifre_Click(sender As Object, e As EventArgs) Handles btnPromjenaSifre.Click
+        Using Pomozna As New PrijenosGrupeForm
+            Pomozna.StaraSifra = txtSifra.Text
+            Pomozna.Posiljalac = PrijenosGrupeForm.Posiljaoc.Partneri
+            ' The callback is set before the modal dialog opens. The dialog is disposed as soon as it closes.
+            Pomozna.SetPartnerCallBack = AddressOf ZamjenaSifreCallBack
+            Pomozna.ShowDialog()
+        End Using
+    End Sub
 End Class

@@ -457,4 +457,32 @@ Partial Public Class PolitikeForm
 		lbnProizvodjac.Text = noviNaziv
 	End Sub
 
+    Private Sub GView_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles GView.KeyDown
+        Select Case e.KeyCode
+            Case Keys.Enter
+                Izmjeni()
+            Case Keys.Delete
+                Brisi()
+        End Select
+    End Sub
+
+    Private Sub GView_RowClick(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowClickEventArgs) Handles GView.RowClick
+        If e.Button = Windows.Forms.MouseButtons.Left And e.Clicks >= 2 Then
+            ' Negative row handles are not data rows, such as group rows, so a double-click on them does nothing.
+            If e.RowHandle < 0 Then Exit Sub
+            Izmjeni()
+        End If
+    End Sub
+
+    Private Sub btnIzmjeni_Click(sender As Object, e As EventArgs) Handles btnIzmjeni.Click
+        Izmjeni()
+    End Sub
+
+    Private Sub btnDelete_Click(sender As Object, e As EventArgs) Handles btnDelete.Click
+        Brisi()
+    End Sub
+
+    Private Sub btnPrintaj_Click(sender As Object, e As EventArgs) Handles btnPrintaj.Click
+        Printaj()
+    End Sub
 End Class

@@ -186,4 +186,103 @@ Partial Public Class SkladForm
     Private Sub txtKonto_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtKonto.EditValueChanged
 
     End Sub
+
+    Private Sub TEXTKontrole_GotFocus(sender As Object, e As EventArgs) _
+        Handles ceIznosPologa.GotFocus, ceIznosZaAkcije.GotFocus, txtAdresa.GotFocus, txtBanka.GotFocus, txtBlagajna.GotFocus,
+            txtDirektor.GotFocus, txtEmail.GotFocus, txtFax.GotFocus, txtInternaPotrosnjaP.GotFocus, txtInternaPotrosnjaR.GotFocus,
+            txtJIB.GotFocus, txtKaloR.GotFocus, txtKonto.GotFocus, txtManjkoviP.GotFocus, txtManjkoviR.GotFocus,
+            txtMarzaP.GotFocus, txtMarzaR.GotFocus, txtNabavnaP.GotFocus, txtNabavnaR.GotFocus, txtNaziv.GotFocus,
+            txtPIB.GotFocus, txtPartnerZaBodove.GotFocus, txtPovecanjeVrijednosti.GotFocus, txtRacun.GotFocus,
+            txtRealizacijaP.GotFocus, txtRealizacijaR.GotFocus, txtSmanjenjeVrijednosti.GotFocus, txtSud.GotFocus,
+            txtTelefon.GotFocus, txtTrosSirovina.GotFocus, txtTrosarina.GotFocus, txtUkalkPorez.GotFocus,
+            txtUlazniPDV.GotFocus, txtUlazniPDVUvoz.GotFocus, txtVisinaFooter.GotFocus, txtVisinaHeadera.GotFocus,
+            txtViskoviP.GotFocus, txtViskoviR.GotFocus, txtVlastitiTrosak.GotFocus, txtWWW.GotFocus, txtZIP.GotFocus
+        ' Selecting all on focus means typing replaces the old value.
+        sender.SelectAll()
+    End Sub
+
+    Private Sub txtKonta_LostFocus(sender As Object, e As EventArgs) _
+        Handles txtBlagajna.LostFocus, txtInternaPotrosnjaP.LostFocus, txtInternaPotrosnjaR.LostFocus, txtKaloR.LostFocus,
+            txtKonto.LostFocus, txtManjkoviP.LostFocus, txtManjkoviR.LostFocus, txtMarzaP.LostFocus, txtMarzaR.LostFocus,
+            txtNabavnaP.LostFocus, txtNabavnaR.LostFocus, txtPovecanjeVrijednosti.LostFocus, txtRealizacijaP.LostFocus,
+            txtRealizacijaR.LostFocus, txtSmanjenjeVrijednosti.LostFocus, txtTrosSirovina.LostFocus, txtTrosarina.LostFocus,
+            txtUkalkPorez.LostFocus, txtUlazniPDV.LostFocus, txtUlazniPDVUvoz.LostFocus, txtViskoviP.LostFocus,
+            txtViskoviR.LostFocus, txtVlastitiTrosak.LostFocus
+        Dim txt As DevExpress.XtraEditors.TextEdit = CType(sender, DevExpress.XtraEditors.TextEdit)
+        If txt.Text = "" Then
+            txt.ToolTip = String.Empty
+            Exit Sub
+        End If
+        cKonto = New classKonta(txt.Text)
+        ' An empty name means the account was not found, so the chart of accounts opens with the typed
+        ' text; KontoCallback fills the field held in trenutniTXT.
+        If cKonto.NazivKonta <> "" Then
+            txt.ToolTip = cKonto.NazivKonta
+        Else
+            Dim f As New KontniPlanForm()
+            trenutniTXT = txt
+            f.SetKontaCallBack = AddressOf KontoCallback
+            ' A leading "-" makes the chart of accounts search by name instead of by code.
+            If txt.Text.StartsWith("-") Then
+                f.VrstaPoziva = VrstaPozivaEnum.Naziv
+            Else
+                f.VrstaPoziva = VrstaPozivaEnum.Sifra
+            End If
+            f.PosiljalacVrijednost = txt.Text
+            If f.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then
+                txt.Text = ""
+                txt.ToolTip = String.Empty
+            End If
+            f.Close()
+        End If
+        cKonto.Dispose()
+    End Sub
+
+    Private Sub KontoCallback(ByVal konto As String, ByVal naziv As String, ByVal naziv2 As String, ByVal tipKonta As String)
+        trenutniTXT.Text = konto
+        trenutniTXT.ToolTip = naziv
+    End Sub
+
+    Private Sub txtObrJed_LostFocus(sender As Object, e As EventArgs) Handles txtObrJed.LostFocus
+        Dim ctl As DevExpress.XtraEditors.TextEdit = CType(sender, DevExpress.XtraEditors.TextEdit)
+        Dim DT As DataRow
+        If Not ctl.Text = "" Then
+            DT = classObrJed.GetObrJed(ctl.Text)
+            ' An empty name means the unit was not found, and the picker opens with the typed text.
+            If DT("OJ_NAZIV") <> "" Then
+                lbnObrJed.Text = DT("OJ_NAZIV")
+            Else
+                Dim cObrJed = New ObrJedForm
+                cObrJed.SetObrJedCallBack = New SetObrJedDelegat(AddressOf Me.ObrJedCallBack)
+                If ctl.Text.StartsWith("-") Then
+                    cObrJed.VrstaPoziva = VrstaPozivaEnum.Naziv
+                Else
+                    cObrJed.VrstaPoziva = VrstaPozivaEnum.Sifra
+                End If
+                cObrJed.PosiljalacVrijednost = ctl.Text
+                If cObrJed.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then
+                    ctl.Text = ""
+                    lbnObrJed.Text = ""
+                End If
+                cObrJed.Close()
+            End If
+        Else
+            lbnObrJed.Text = ""
+        End If
+    End Sub
+
+    Private Sub ObrJedCallBack(ByVal id As String, ByVal naziv As String)
+        txtObrJed.Text = id
+        lbnObrJed.Text = naziv
+    End Sub
+
+    Private Sub imgHeader_ImageChanged(sender As Object, e As EventArgs) Handles imgHeader.ImageChanged
+        ' The header picture is saved only when this flag is set.
+        bSlikaHeaderPromjenjena = True
+    End Sub
+
+    Private Sub imgFooter_ImageChanged(sender As Object, e As EventArgs) Handles imgFooter.ImageChanged
+        ' The footer picture is saved only when this flag is set.
+        bSlikaFooterPromjenjena = True
+    End Sub
 End Class

@@ -287,4 +287,138 @@ Partial Public Class UgovoriODForm
 
     Public Delegate Sub ToDoDelegat()
 
+    Private Sub TEXTKontrole_GotFocus(sender As Object, e As EventArgs) _
+        Handles ceBruto.GotFocus, ceBrutoII.GotFocus, ceNepogodePosto.GotFocus, cePIOPosto.GotFocus, cePorezPosto.GotFocus,
+            ceVodaPosto.GotFocus, ceZDRPosto.GotFocus, txtBroj.GotFocus, txtObavezaDJE.GotFocus, txtObavezaNEPOG.GotFocus,
+            txtObavezaNETO.GotFocus, txtObavezaNEZ.GotFocus, txtObavezaPIO.GotFocus, txtObavezaPOREZ.GotFocus,
+            txtObavezaVODA.GotFocus, txtObavezaZDR.GotFocus, txtObrJed.GotFocus, txtPartner.GotFocus, txtTROSAKDJE.GotFocus,
+            txtTROSAKPorez.GotFocus, txtTrosakNEPOG.GotFocus, txtTrosakNETO0.GotFocus, txtTrosakNETO1.GotFocus,
+            txtTrosakNETO2.GotFocus, txtTrosakNEZ.GotFocus, txtTrosakPIO.GotFocus, txtTrosakVODA.GotFocus,
+            txtTrosakZDR.GotFocus
+        ' Selecting all on focus means typing replaces the old value.
+        sender.SelectAll()
+    End Sub
+
+    Private Sub ceNeto_GotFocus(sender As Object, e As EventArgs) Handles ceNeto.GotFocus
+        ' ceNeto_LostFocus recomputes only when the net differs from the value it had here.
+        decStariNeto = ceNeto.EditValue
+        sender.SelectAll()
+    End Sub
+
+    Private Sub txtKonta_LostFocus(sender As Object, e As EventArgs) _
+        Handles txtObavezaDJE.LostFocus, txtObavezaNEPOG.LostFocus, txtObavezaNETO.LostFocus, txtObavezaNEZ.LostFocus,
+            txtObavezaPIO.LostFocus, txtObavezaPOREZ.LostFocus, txtObavezaVODA.LostFocus, txtObavezaZDR.LostFocus,
+            txtTROSAKDJE.LostFocus, txtTROSAKPorez.LostFocus, txtTrosakNEPOG.LostFocus, txtTrosakNETO0.LostFocus,
+            txtTrosakNETO1.LostFocus, txtTrosakNETO2.LostFocus, txtTrosakNEZ.LostFocus, txtTrosakPIO.LostFocus,
+            txtTrosakVODA.LostFocus, txtTrosakZDR.LostFocus
+        Dim txt As DevExpress.XtraEditors.TextEdit = CType(sender, DevExpress.XtraEditors.TextEdit)
+        If txt.Text = "" Then
+            txt.ToolTip = String.Empty
+            Exit Sub
+        End If
+        cKonto = New classKonta(txt.Text)
+        ' An empty name means the account was not found, so the chart of accounts opens with the typed
+        ' text; KontoCallback fills the field held in trenutniTXT.
+        If cKonto.NazivKonta <> "" Then
+            txt.ToolTip = cKonto.NazivKonta
+        Else
+            Dim f As New KontniPlanForm()
+            trenutniTXT = txt
+            f.SetKontaCallBack = AddressOf KontoCallback
+            ' A leading "-" makes the chart of accounts search by name instead of by code.
+            If txt.Text.StartsWith("-") Then
+                f.VrstaPoziva = VrstaPozivaEnum.Naziv
+            Else
+                f.VrstaPoziva = VrstaPozivaEnum.Sifra
+            End If
+            f.PosiljalacVrijednost = txt.Text
+            If f.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then
+                txt.Text = ""
+                txt.ToolTip = String.Empty
+            End If
+            f.Close()
+        End If
+        cKonto.Dispose()
+    End Sub
+
+    Private Sub KontoCallback(ByVal konto As String, ByVal naziv As String, ByVal naziv2 As String, ByVal tipKonta As String)
+        trenutniTXT.Text = konto
+        trenutniTXT.ToolTip = naziv
+    End Sub
+
+    Private Sub txtPartner_LostFocus(sender As Object, e As EventArgs) Handles txtPartner.LostFocus
+        Dim txt As DevExpress.XtraEditors.TextEdit = CType(sender, DevExpress.XtraEditors.TextEdit)
+        If txt.Text = "" Then
+            Me.lbnPartner.Text = ""
+        Else
+            Me.cPartner = New classPartneri(txt.Text)
+            ' An empty Naziv means the code matched no partner, so the partner search opens prefilled
+            ' with the typed text.
+            If Me.cPartner.Naziv <> "" Then
+                Me.lbnPartner.Text = Me.cPartner.Naziv
+            Else
+                Dim fPar As New PartneriForm(1)
+                ' A leading "-" makes the search run by name instead of by code.
+                If txt.Text.StartsWith("-") Then
+                    fPar.VrstaPoziva = VrstaPozivaEnum.Naziv
+                End If
+                fPar.SetPartnerCallBack = New SetPartnerDelegat(AddressOf PartnerCallback)
+                fPar.PosiljalacVrijednost = txt.Text
+                If fPar.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then
+                    txt.Text = ""
+                    Me.lbnPartner.Text = ""
+                End If
+                fPar.Close()
+            End If
+            Me.cPartner.Dispose()
+        End If
+    End Sub
+
+    Private Sub PartnerCallback(ByVal sifra As String, ByVal Naziv As String)
+        txtPartner.Text = sifra
+        lbnPartner.Text = Naziv
+    End Sub
+
+    Private Sub txtObrJed_LostFocus(sender As Object, e As EventArgs) Handles txtObrJed.LostFocus
+        Dim ctl As DevExpress.XtraEditors.TextEdit = CType(sender, DevExpress.XtraEditors.TextEdit)
+        Dim DT As DataRow
+        If Not ctl.Text = "" Then
+            DT = classObrJed.GetObrJed(ctl.Text)
+            ' An empty name means the unit was not found, and the picker opens with the typed text.
+            If DT("OJ_NAZIV") <> "" Then
+                lbnObrJed.Text = DT("OJ_NAZIV")
+            Else
+                Dim cObrJed = New ObrJedForm
+                cObrJed.SetObrJedCallBack = New SetObrJedDelegat(AddressOf Me.ObrJedCallBack)
+                If ctl.Text.StartsWith("-") Then
+                    cObrJed.VrstaPoziva = VrstaPozivaEnum.Naziv
+                Else
+                    cObrJed.VrstaPoziva = VrstaPozivaEnum.Sifra
+                End If
+                cObrJed.PosiljalacVrijednost = ctl.Text
+                If cObrJed.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then
+                    ctl.Text = ""
+                    lbnObrJed.Text = ""
+                End If
+                cObrJed.Close()
+            End If
+        Else
+            lbnObrJed.Text = ""
+        End If
+    End Sub
+
+    Private Sub ObrJedCallBack(ByVal id As String, ByVal naziv As String)
+        txtObrJed.Text = id
+        lbnObrJed.Text = naziv
+    End Sub
+
+    Private Sub btnSnimi_Click(sender As Object, e As EventArgs) Handles btnSnimi.Click
+        Snimi()
+    End Sub
+
+    Private Sub rgEntiteti_EditValueChanged(sender As Object, e As EventArgs) Handles rgEntiteti.EditValueChanged
+        If isLoading Then Return
+        ' The rates of the chosen entity are set and recomputed as when the non-resident box changes.
+        chkNerezidenti_CheckedChanged(chkNerezidenti, EventArgs.Empty)
+    End Sub
 End Class
