@@ -586,5 +586,118 @@ Partial Public Class ArtikliForm
 
     End Sub
 
+    Private Sub TEXTKontrole_GotFocus(sender As Object, e As EventArgs) _
+        Handles MRUMarka.GotFocus, MRURang.GotFocus, ceAmbalazaCijena.GotFocus, ceAmbalazaKapacitet.GotFocus,
+            ceKalo.GotFocus, ceMasaBruto.GotFocus, ceMasaNeto.GotFocus, ceZapremina.GotFocus, mruBrend.GotFocus,
+            mruZamjenski.GotFocus, txtCarinskaTarifa.GotFocus, txtFZO.GotFocus, txtGarancija.GotFocus, txtJM.GotFocus,
+            txtKatBr.GotFocus, txtKontoPrihoda.GotFocus, txtNaziv2.GotFocus, txtOrigBroj.GotFocus, txtPakovanje.GotFocus,
+            txtProizvodjac.GotFocus, txtSifra.GotFocus, txtTekDok.GotFocus, txtUvoznik.GotFocus
+        ' Selecting all on focus means typing replaces the old value.
+        sender.SelectAll()
+    End Sub
 
+    Private Sub imgArtikal_ImageChanged(sender As Object, e As EventArgs) Handles imgArtikal.ImageChanged
+        ' The picture is saved only when this flag is set.
+        bSlikaPromjenjena = True
+    End Sub
+
+    Private Sub txtKontoPrihoda_LostFocus(sender As Object, e As EventArgs) Handles txtKontoPrihoda.LostFocus
+        Dim txt As DevExpress.XtraEditors.TextEdit = CType(sender, DevExpress.XtraEditors.TextEdit)
+        If txt.Text <> "" Then
+            cKonto = New classKonta(txt.Text)
+            ' An empty name means the account was not found, so the chart of accounts opens with the typed text.
+            If cKonto.NazivKonta <> "" Then
+                lbnKontoPrihoda.Text = cKonto.NazivKonta
+            Else
+                Dim f As New KontniPlanForm()
+                f.SetKontaCallBack = AddressOf KontoCallback
+                ' A leading "-" makes the chart of accounts search by name instead of by code.
+                If txt.Text.StartsWith("-") = True Then
+                    f.VrstaPoziva = VrstaPozivaEnum.Naziv
+                Else
+                    f.VrstaPoziva = VrstaPozivaEnum.Sifra
+                End If
+                f.PosiljalacVrijednost = txt.Text
+                If f.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then
+                    txt.Text = ""
+                    lbnKontoPrihoda.Text = ""
+                End If
+                f.Close()
+            End If
+            cKonto.Dispose()
+        Else
+            lbnKontoPrihoda.Text = ""
+        End If
+    End Sub
+
+    Private Sub KontoCallback(ByVal konto As String, ByVal naziv As String, ByVal naziv2 As String, ByVal tipKonta As String)
+        txtKontoPrihoda.Text = konto
+        lbnKontoPrihoda.Text = naziv
+    End Sub
+
+    Private Sub txtProizvodjac_LostFocus(sender As Object, e As EventArgs) Handles txtProizvodjac.LostFocus
+        Dim txt As DevExpress.XtraEditors.TextEdit = CType(sender, DevExpress.XtraEditors.TextEdit)
+        If txt.Text = "" Then
+            Me.lbnProizvodjac.Text = ""
+        Else
+            Me.cPartner = New classPartneri(txt.Text)
+            ' An empty Naziv means the code matched no partner, so the partner search opens prefilled
+            ' with the typed text.
+            If Me.cPartner.Naziv <> "" Then
+                Me.lbnProizvodjac.Text = Me.cPartner.Naziv
+            Else
+                Dim fPar As New PartneriForm(1)
+                ' A leading "-" makes the search run by name instead of by code.
+                If txt.Text.StartsWith("-") Then
+                    fPar.VrstaPoziva = VrstaPozivaEnum.Naziv
+                End If
+                fPar.SetPartnerCallBack = New SetPartnerDelegat(AddressOf ProizvodjacCallback)
+                fPar.PosiljalacVrijednost = txt.Text
+                If fPar.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then
+                    txt.Text = ""
+                    Me.lbnProizvodjac.Text = ""
+                End If
+                fPar.Close()
+            End If
+            Me.cPartner.Dispose()
+        End If
+    End Sub
+
+    Private Sub ProizvodjacCallback(ByVal sifra As String, ByVal Naziv As String)
+        txtProizvodjac.Text = sifra
+        lbnProizvodjac.Text = Naziv
+    End Sub
+
+    Private Sub txtUvoznik_LostFocus(sender As Object, e As EventArgs) Handles txtUvoznik.LostFocus
+        Dim txt As DevExpress.XtraEditors.TextEdit = CType(sender, DevExpress.XtraEditors.TextEdit)
+        If txt.Text = "" Then
+            Me.lbnUvoznik.Text = ""
+        Else
+            Me.cPartner = New classPartneri(txt.Text)
+            ' An empty Naziv means the code matched no partner, so the partner search opens prefilled
+            ' with the typed text.
+            If Me.cPartner.Naziv <> "" Then
+                Me.lbnUvoznik.Text = Me.cPartner.Naziv
+            Else
+                Dim fPar As New PartneriForm(1)
+                ' A leading "-" makes the search run by name instead of by code.
+                If txt.Text.StartsWith("-") Then
+                    fPar.VrstaPoziva = VrstaPozivaEnum.Naziv
+                End If
+                fPar.SetPartnerCallBack = New SetPartnerDelegat(AddressOf UvoznikCallback)
+                fPar.PosiljalacVrijednost = txt.Text
+                If fPar.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then
+                    txt.Text = ""
+                    Me.lbnUvoznik.Text = ""
+                End If
+                fPar.Close()
+            End If
+            Me.cPartner.Dispose()
+        End If
+    End Sub
+
+    Private Sub UvoznikCallback(ByVal sifra As String, ByVal Naziv As String)
+        txtUvoznik.Text = sifra
+        lbnUvoznik.Text = Naziv
+    End Sub
 End Class

@@ -386,7 +386,7 @@ Partial Public Class GKKUFKIFForm
         End If
     End Sub
 
-    Private Sub cm_sumnjivi_Click(sender As Object, e As EventArgs)
+    Private Sub cm_sumnjivi_Click(sender As Object, e As EventArgs) Handles cm_sumnjivi.Click
         ' Once set, isBojaMode stays on, so every later save recolours the grid.
         isBojaMode = True
 

@@ -690,4 +690,184 @@ Partial Public Class GKSingleBLForm
         End If
 
     End Function
+
+    Private Sub TEXTKontrole_GotFocus(sender As Object, e As EventArgs) _
+        Handles LookUpPDVKnjiga.GotFocus, ceOsnovicaIzlaz.GotFocus, ceOsnovicaUlaz.GotFocus, cePDVIznos.GotFocus,
+            deDatumDok.GotFocus, deDatumNaloga.GotFocus, txtBrojNaloga.GotFocus, txtDokument.GotFocus, txtKontoTroska.GotFocus,
+            txtObrJed.GotFocus, txtOpisKnjizenja.GotFocus, txtPartner.GotFocus
+        ' Selecting all on focus means typing replaces the old value.
+        sender.SelectAll()
+    End Sub
+
+    Private Sub ceDuguje_GotFocus(sender As Object, e As EventArgs) Handles ceDuguje.GotFocus
+        _oldValue = ceDuguje.EditValue
+        sender.SelectAll()
+    End Sub
+
+    Private Sub cePotrazuje_GotFocus(sender As Object, e As EventArgs) Handles cePotrazuje.GotFocus
+        _oldValue = cePotrazuje.EditValue
+        sender.SelectAll()
+    End Sub
+
+    Private Sub btnIzlaz_Click(sender As Object, e As EventArgs) Handles btnIzlaz.Click
+        Sviraj("OTKAZ")
+
+        Me.Close()
+    End Sub
+
+    Private Sub btnSnimi_Click(sender As Object, e As EventArgs) Handles btnSnimi.Click
+        If GL_PRO = 0 AndAlso gOnlineOffLine = 1 Then
+            ' Saving to this database goes ahead only if the user confirms; gYesNo of 0 stops here.
+            ShowYesNo("Ovo je ARHIVSKA verzija baze.", "Da li ste sigurni da želite nastaviti?", "lorneTra EDI", True)
+            If gYesNo = 0 Then Exit Sub
+        End If
+
+        If Knjizenje() Then _BrojStavki += 1
+    End Sub
+
+    Private Sub txtBrojNaloga_LostFocus(sender As Object, e As EventArgs) Handles txtBrojNaloga.LostFocus
+        ' The date is looked up only when both the order type and the number are known.
+        If txtBrojNaloga.Text = "" OrElse LookUpVN.EditValue Is Nothing Then
+            Return
+        End If
+        deDatumNaloga.Text = classGKSingle.GetNalogDatum(LookUpVN.EditValue, txtBrojNaloga.EditValue, gUserGodina, #12/31/1904#)
+    End Sub
+
+    Private Sub txtKontoBlagajne_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles txtKontoBlagajne.Validating
+        Dim txt As DevExpress.XtraEditors.TextEdit = CType(sender, DevExpress.XtraEditors.TextEdit)
+        If txt.Text <> "" Then
+            Dim cKonta As New classKonta(txt.Text)
+            ' An empty name means the account was not found, so the chart of accounts opens with the typed text.
+            If cKonta.NazivKonta <> "" Then
+                lbnKontoBlagajne.Text = cKonta.NazivKonta
+            Else
+                Dim f As New KontniPlanForm()
+                f.SetKontaCallBack = AddressOf KontoBlagajneCallback
+                ' A leading "-" makes the chart of accounts search by name instead of by code.
+                If txt.Text.StartsWith("-") = True Then
+                    f.VrstaPoziva = VrstaPozivaEnum.Naziv
+                Else
+                    f.VrstaPoziva = VrstaPozivaEnum.Sifra
+                End If
+                f.PosiljalacVrijednost = txt.Text
+                If f.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then
+                    txt.Text = ""
+                    lbnKontoBlagajne.Text = ""
+                    e.Cancel = True
+                End If
+                f.Close()
+            End If
+            cKonta.Dispose()
+        Else
+            lbnKontoBlagajne.Text = ""
+        End If
+    End Sub
+
+    Private Sub KontoBlagajneCallback(ByVal konto As String, ByVal naziv As String, ByVal naziv2 As String, ByVal tipKonta As String)
+        txtKontoBlagajne.Text = konto
+        lbnKontoBlagajne.Text = naziv
+    End Sub
+
+    Private Sub txtKontoTroska_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles txtKontoTroska.Validating
+        Dim txt As DevExpress.XtraEditors.TextEdit = CType(sender, DevExpress.XtraEditors.TextEdit)
+        If txt.Text <> "" Then
+            Dim cKonta As New classKonta(txt.Text)
+            ' An empty name means the account was not found, so the chart of accounts opens with the typed text.
+            If cKonta.NazivKonta <> "" Then
+                lbnKonto.Text = cKonta.NazivKonta
+            Else
+                Dim f As New KontniPlanForm()
+                f.SetKontaCallBack = AddressOf KontoTroskaCallback
+                ' A leading "-" makes the chart of accounts search by name instead of by code.
+                If txt.Text.StartsWith("-") = True Then
+                    f.VrstaPoziva = VrstaPozivaEnum.Naziv
+                Else
+                    f.VrstaPoziva = VrstaPozivaEnum.Sifra
+                End If
+                f.PosiljalacVrijednost = txt.Text
+                If f.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then
+                    txt.Text = ""
+                    lbnKonto.Text = ""
+                    e.Cancel = True
+                End If
+                f.Close()
+            End If
+            cKonta.Dispose()
+        Else
+            lbnKonto.Text = ""
+        End If
+    End Sub
+
+    Private Sub KontoTroskaCallback(ByVal konto As String, ByVal naziv As String, ByVal naziv2 As String, ByVal tipKonta As String)
+        txtKontoTroska.Text = konto
+        lbnKonto.Text = naziv
+    End Sub
+
+    Private Sub txtObrJed_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles txtObrJed.Validating
+        Dim ctl As DevExpress.XtraEditors.TextEdit = CType(sender, DevExpress.XtraEditors.TextEdit)
+        Dim DT As DataRow
+        If Not ctl.Text = "" Then
+            DT = classObrJed.GetObrJed(ctl.Text)
+            ' An empty name means the unit was not found, and the picker opens with the typed text.
+            If DT("OJ_NAZIV") <> "" Then
+                lbnObrJed.Text = DT("OJ_NAZIV")
+            Else
+                Dim cObrJed = New ObrJedForm
+                cObrJed.SetObrJedCallBack = New SetObrJedDelegat(AddressOf Me.ObrJedCallBack)
+                If ctl.Text.StartsWith("-") Then
+                    cObrJed.VrstaPoziva = VrstaPozivaEnum.Naziv
+                Else
+                    cObrJed.VrstaPoziva = VrstaPozivaEnum.Sifra
+                End If
+                cObrJed.PosiljalacVrijednost = ctl.Text
+                If cObrJed.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then
+                    ctl.Text = ""
+                    lbnObrJed.Text = ""
+                    e.Cancel = True
+                End If
+                cObrJed.Close()
+            End If
+        Else
+            lbnObrJed.Text = ""
+        End If
+    End Sub
+
+    Private Sub ObrJedCallBack(ByVal id As String, ByVal naziv As String)
+        txtObrJed.Text = id
+        lbnObrJed.Text = naziv
+    End Sub
+
+    Private Sub txtPartner_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles txtPartner.Validating
+        Dim txt As DevExpress.XtraEditors.TextEdit = CType(sender, DevExpress.XtraEditors.TextEdit)
+        If txt.Text = "" Then
+            Me.lbnPartner.Text = ""
+        Else
+            Me.cPartner = New classPartneri(txt.Text)
+            ' An empty Naziv means the code matched no partner, so the partner search opens prefilled
+            ' with the typed text.
+            If Me.cPartner.Naziv <> "" Then
+                Me.lbnPartner.Text = Me.cPartner.Naziv
+            Else
+                Dim fPar As New PartneriForm(1)
+                ' A leading "-" makes the search run by name instead of by code.
+                If txt.Text.StartsWith("-") Then
+                    fPar.VrstaPoziva = VrstaPozivaEnum.Naziv
+                End If
+                fPar.SetPartnerCallBack = New SetPartnerDelegat(AddressOf PartnerCallback)
+                fPar.PosiljalacVrijednost = txt.Text
+                If fPar.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then
+                    txt.Text = ""
+                    Me.lbnPartner.Text = ""
+                    e.Cancel = True
+                End If
+                fPar.Close()
+            End If
+            Me.cPartner.Dispose()
+        End If
+    End Sub
+
+    Private Sub PartnerCallback(ByVal sifra As String, ByVal Naziv As String)
+        txtPartner.Text = sifra
+        lbnPartner.Text = Naziv
+    End Sub
 End Class

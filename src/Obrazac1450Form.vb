@@ -40,4 +40,17 @@ Partial Public Class Obrazac1450Form
     Dim myTip As String
     Dim MyTitle As String
     Dim myID As String
+
+    Private Sub TEXTKontrole_GotFocus(sender As Object, e As EventArgs) _
+        Handles t01A.GotFocus, t01B.GotFocus, t01BR.GotFocus, t01REF.GotFocus, t01TEL.GotFocus, t02A.GotFocus,
+            t02B.GotFocus, t02BRA.GotFocus, t02BRB.GotFocus, t02C.GotFocus, t03BR.GotFocus, t04BR.GotFocus,
+            t05A.GotFocus, t05B.GotFocus, t05C.GotFocus, t06A.GotFocus, t06B.GotFocus, t07A.GotFocus, t07B.GotFocus,
+            t07C.GotFocus, t08A.GotFocus, t08B.GotFocus, t09A.GotFocus, t09B.GotFocus, t09C.GotFocus, t09D.GotFocus,
+            t10A.GotFocus, t10B.GotFocus, t11BR.GotFocus, t12A.GotFocus, t12B.GotFocus, t12C.GotFocus, t12D.GotFocus,
+            t12E.GotFocus, t12F.GotFocus, t12G.GotFocus, t13A1.GotFocus, t13A2.GotFocus, t13B1.GotFocus,
+            t13B2.GotFocus, t13C1.GotFocus, t13C2.GotFocus, t13D1.GotFocus, t13D2.GotFocus, t13E1.GotFocus,
+            t13E2.GotFocus, t13F1.GotFocus, t13F2.GotFocus, t14A.GotFocus, t14B.GotFocus
+        ' Selecting all on focus means typing replaces the old value.
+        sender.SelectAll()
+    End Sub
 End Class

@@ -796,4 +796,39 @@ Partial Public Class POSForm
 
     End Sub
 
+    Private Sub TEXTKontrole_GotFocus(sender As Object, e As EventArgs) _
+        Handles ceCijena2.GotFocus, ceIznos2.GotFocus, ceKolicina.GotFocus, ceKolicina2.GotFocus, cePopust.GotFocus,
+            cePopust2.GotFocus, txtKupac.GotFocus, txtRecept.GotFocus
+        ' Selecting all on focus means typing replaces the old value.
+        sender.SelectAll()
+    End Sub
+
+    Private Sub ceKontrole_Spin(sender As Object, e As DevExpress.XtraEditors.Controls.SpinEventArgs) _
+        Handles ceCijena2.Spin, ceIznos2.Spin, ceKolicina.Spin, ceKolicina2.Spin, cePopust.Spin, cePopust2.Spin,
+            txtKupac.Spin, txtRecept.Spin, txtSifra.Spin
+        If e.IsSpinUp Then
+            ' Spin up moves focus back one field and spin down moves it forward; the value itself is not changed.
+            SendKeys.Send("+{tab}")
+        Else
+            SendKeys.Send("{tab}")
+        End If
+        e.Handled = True
+    End Sub
+
+    Private Sub btnIzmjeni_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnIzmjeni.ItemClick
+        IzmjeniProc()
+    End Sub
+
+    Private Sub btnParametri_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnParametri.ItemClick
+        ParametriProc()
+    End Sub
+
+    Private Sub btnReklamirani_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnReklamirani.ItemClick
+        ReklamiraniProc()
+    End Sub
+
+    Private Sub cm_ArtikalInfo_Click(sender As Object, e As EventArgs) _
+        Handles cm_ArtikalInfo.Click, cm_ArtikalInfo2.Click
+        ArtikalInfoProc("")
+    End Sub
 End Class
