@@ -200,6 +200,8 @@ Namespace DevExpress.XtraBars.Ribbon
                 ti.Alignment = ToolStripItemAlignment.Right
                 MyBase.Items.Add(ti)
             Next
+            ' One line of menus, not the height the designer gave the ribbon.
+            Height = TextRenderer.MeasureText("Ag", Font).Height + 10
         End Sub
     End Class
 
