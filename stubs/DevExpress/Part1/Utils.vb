@@ -96,7 +96,13 @@ Namespace DevExpress.Utils
         Friend Sub ApplyTo(c As Control)
             If _font IsNot Nothing AndAlso Options.UseFont Then c.Font = _font
             If Not _foreColor.IsEmpty AndAlso Options.UseForeColor Then c.ForeColor = _foreColor
-            If Not _backColor.IsEmpty AndAlso Options.UseBackColor Then c.BackColor = _backColor
+            If Not _backColor.IsEmpty AndAlso Options.UseBackColor Then
+                Try
+                    c.BackColor = _backColor
+                Catch ex As ArgumentException
+                    ' A control that cannot be see-through keeps its own colour.
+                End Try
+            End If
         End Sub
 
         Friend Function ContentAlignment() As System.Drawing.ContentAlignment

@@ -774,7 +774,7 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub OnGotFocus(e As EventArgs)
             Dim f = Properties.AppearanceFocused
-            If f.Options.UseBackColor AndAlso Not f.BackColor.IsEmpty Then MyBase.BackColor = f.BackColor
+            If f.Options.UseBackColor AndAlso Not f.BackColor.IsEmpty AndAlso f.BackColor.A = 255 Then MyBase.BackColor = f.BackColor
             MyBase.OnGotFocus(e)
         End Sub
 
@@ -784,10 +784,11 @@ Namespace DevExpress.XtraEditors
             MyBase.OnLostFocus(e)
         End Sub
 
+        ' A text box cannot be see-through: a transparent colour leaves it its own.
         Private Sub ApplyBackColor()
             Dim c = Properties.Appearance.BackColor
             If [ReadOnly] AndAlso Not Properties.AppearanceReadOnly.BackColor.IsEmpty Then c = Properties.AppearanceReadOnly.BackColor
-            If c.IsEmpty Then MyBase.ResetBackColor() Else MyBase.BackColor = c
+            If c.IsEmpty OrElse c.A < 255 Then MyBase.ResetBackColor() Else MyBase.BackColor = c
         End Sub
 
         Friend Overridable Sub PropertiesChanged() Implements IPropertiesOwner.PropertiesChanged
@@ -1242,7 +1243,7 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub OnGotFocus(e As EventArgs)
             Dim f = _properties.AppearanceFocused
-            If f.Options.UseBackColor AndAlso Not f.BackColor.IsEmpty Then MyBase.BackColor = f.BackColor
+            If f.Options.UseBackColor AndAlso Not f.BackColor.IsEmpty AndAlso f.BackColor.A = 255 Then MyBase.BackColor = f.BackColor
             MyBase.OnGotFocus(e)
         End Sub
 
@@ -1251,9 +1252,10 @@ Namespace DevExpress.XtraEditors
             MyBase.OnLostFocus(e)
         End Sub
 
+        ' A combo box cannot be see-through: a transparent colour leaves it its own.
         Private Sub ApplyBackColor()
             Dim c = _properties.Appearance.BackColor
-            If c.IsEmpty Then MyBase.ResetBackColor() Else MyBase.BackColor = c
+            If c.IsEmpty OrElse c.A < 255 Then MyBase.ResetBackColor() Else MyBase.BackColor = c
         End Sub
 
         Friend Overridable Sub PropertiesChanged() Implements IPropertiesOwner.PropertiesChanged
