@@ -536,13 +536,19 @@ Namespace DevExpress.XtraEditors
             End Using
         End Sub
 
+        Private _onArrow As Boolean
+
+        Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            _onArrow = e.Button = MouseButtons.Left AndAlso e.X >= Width - ArrowWidth
+            MyBase.OnMouseDown(e)
+        End Sub
+
         Protected Overrides Sub OnClick(e As EventArgs)
-            If DropDownControl IsNot Nothing Then
-                Dim pos = PointToClient(Control.MousePosition)
-                If pos.X >= Width - ArrowWidth AndAlso ClientRectangle.Contains(pos) Then
-                    ShowDropDown()
-                    Return
-                End If
+            Dim onArrow = _onArrow
+            _onArrow = False
+            If onArrow AndAlso DropDownControl IsNot Nothing Then
+                ShowDropDown()
+                Return
             End If
             MyBase.OnClick(e)
         End Sub
