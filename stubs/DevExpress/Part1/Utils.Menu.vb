@@ -4,7 +4,7 @@ Namespace DevExpress.Utils.Menu
     Public Class DXMenuItem
         Private ReadOnly _click As EventHandler
 
-        Public Sub New()
+        Protected Sub New()
         End Sub
 
         Public Sub New(caption As String, click As EventHandler)

@@ -184,8 +184,8 @@ Namespace DevExpress.Utils
             Me.Y = y
         End Sub
 
-        Public Property X As Single
-        Public Property Y As Single
+        Friend ReadOnly X As Single
+        Friend ReadOnly Y As Single
     End Class
 
     Public Class KeyShortcut
@@ -193,7 +193,7 @@ Namespace DevExpress.Utils
             Me.Key = key
         End Sub
 
-        Public ReadOnly Property Key As Keys
+        Friend ReadOnly Key As Keys
     End Class
 
     ' Images by index, with the names the designer gives them.
@@ -337,8 +337,8 @@ Namespace DevExpress.Utils
             Me.Text = text
         End Sub
 
-        Public ReadOnly Property [Object] As Object
-        Public ReadOnly Property Text As String
+        Friend ReadOnly [Object] As Object
+        Friend ReadOnly Text As String
     End Class
 
     Public Class SuperToolTip

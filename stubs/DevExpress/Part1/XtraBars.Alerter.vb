@@ -50,9 +50,9 @@ Namespace DevExpress.XtraBars.Alerter
             Me.Image = image
         End Sub
 
-        Public ReadOnly Property Caption As String
-        Public ReadOnly Property Text As String
-        Public ReadOnly Property Image As Image
+        Friend ReadOnly Caption As String
+        Friend ReadOnly Text As String
+        Friend ReadOnly Image As Image
     End Class
 
 End Namespace

@@ -17,7 +17,7 @@ Namespace DevExpress.XtraBars.Docking
             Me.Panel = panel
         End Sub
 
-        Public ReadOnly Property Panel As DockPanel
+        Friend ReadOnly Panel As DockPanel
     End Class
 
     Public Delegate Sub DockPanelCancelEventHandler(sender As Object, e As DockPanelCancelEventArgs)

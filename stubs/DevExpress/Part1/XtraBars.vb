@@ -38,7 +38,7 @@ Namespace DevExpress.XtraBars
         End Sub
 
         Public ReadOnly Property Item As BarItem
-        Public ReadOnly Property Link As BarItemLink
+        Friend ReadOnly Link As BarItemLink
     End Class
 
     Public Class BarShortcut
@@ -46,7 +46,7 @@ Namespace DevExpress.XtraBars
             Me.Key = key
         End Sub
 
-        Public ReadOnly Property Key As Keys
+        Friend ReadOnly Key As Keys
     End Class
 
     Public Class BarItemImageOptions
@@ -271,7 +271,7 @@ Namespace DevExpress.XtraBars
             LinksPersistInfo = New LinksInfo(ItemLinks)
         End Sub
 
-        Public ReadOnly Property ItemLinks As BarItemLinkCollection
+        Friend ReadOnly ItemLinks As BarItemLinkCollection
         Public ReadOnly Property LinksPersistInfo As LinksInfo
 
         Friend Overrides Function CreateStripItem(link As BarItemLink) As ToolStripItem
@@ -290,7 +290,7 @@ Namespace DevExpress.XtraBars
         End Sub
 
         Public ReadOnly Property Item As BarItem
-        Public Property BeginGroup As Boolean
+        Friend ReadOnly BeginGroup As Boolean
 
         Public ReadOnly Property ItemId As Integer
             Get
@@ -353,8 +353,8 @@ Namespace DevExpress.XtraBars
             Me.BeginGroup = beginGroup
         End Sub
 
-        Public ReadOnly Property Item As BarItem
-        Public ReadOnly Property BeginGroup As Boolean
+        Friend ReadOnly Item As BarItem
+        Friend ReadOnly BeginGroup As Boolean
     End Class
 
     ' The designer's list of links; each one becomes a link of the owner.
@@ -422,7 +422,7 @@ Namespace DevExpress.XtraBars
             LinksPersistInfo = New LinksInfo(ItemLinks)
         End Sub
 
-        Public ReadOnly Property ItemLinks As BarItemLinkCollection
+        Friend ReadOnly ItemLinks As BarItemLinkCollection
         Public ReadOnly Property LinksPersistInfo As LinksInfo
         Public ReadOnly Property OptionsBar As New BarOptions
         Public Property BarName As String
@@ -459,8 +459,8 @@ Namespace DevExpress.XtraBars
             Me.Guid = guid
         End Sub
 
-        Public ReadOnly Property Name As String
-        Public ReadOnly Property Guid As Guid
+        Friend ReadOnly Name As String
+        Friend ReadOnly Guid As Guid
     End Class
 
     Public Class BarPropertiesBar

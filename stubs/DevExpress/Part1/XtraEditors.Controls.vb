@@ -48,7 +48,7 @@ Namespace DevExpress.XtraEditors.Controls
             Me.NewValue = newValue
         End Sub
 
-        Public ReadOnly Property OldValue As Object
+        Friend ReadOnly OldValue As Object
         Public ReadOnly Property NewValue As Object
     End Class
 
@@ -153,8 +153,8 @@ Namespace DevExpress.XtraEditors.Controls
             Me.New(fieldName, caption, width, formatType, formatString, visible, alignment, sortOrder)
         End Sub
 
-        Public Property FieldName As String
-        Public Property Caption As String
+        Friend ReadOnly FieldName As String
+        Friend ReadOnly Caption As String
         Public Property Width As Integer
         Public Property Alignment As DevExpress.Utils.HorzAlignment
         Public Property FormatString As String
@@ -178,8 +178,8 @@ Namespace DevExpress.XtraEditors.Controls
             EditValue = link
         End Sub
 
-        Public Property EditValue As Object
-        Public Property Handled As Boolean
+        Friend ReadOnly EditValue As Object
+        Friend Handled As Boolean
     End Class
 
     Public Delegate Sub OpenLinkEventHandler(sender As Object, e As OpenLinkEventArgs)
@@ -213,7 +213,7 @@ Namespace DevExpress.XtraEditors.Controls
             _description = description
         End Sub
 
-        Public Property Value As Object
+        Friend ReadOnly Value As Object
 
         Public Property Description As String
             Get

@@ -152,8 +152,6 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItemButtonEdit
 
         Public Property ShowDropDown As ShowDropDown
-        Public Property PopupBorderStyle As PopupBorderStyles
-        Public Property CloseUpKey As KeyShortcut
         Public Property ImmediatePopup As Boolean
         Public Property PopupSizeable As Boolean
         Public Property PopupResizeMode As ResizeMode

@@ -18,10 +18,10 @@ Namespace DevExpress.XtraLayout.Utils
             Me.Bottom = bottom
         End Sub
 
-        Public ReadOnly Property Left As Integer
-        Public ReadOnly Property Right As Integer
-        Public ReadOnly Property Top As Integer
-        Public ReadOnly Property Bottom As Integer
+        Friend ReadOnly Left As Integer
+        Friend ReadOnly Right As Integer
+        Friend ReadOnly Top As Integer
+        Friend ReadOnly Bottom As Integer
     End Class
 
 End Namespace

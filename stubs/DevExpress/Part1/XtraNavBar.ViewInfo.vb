@@ -6,7 +6,7 @@ Namespace DevExpress.XtraNavBar.ViewInfo
             Me.SkinName = skinName
         End Sub
 
-        Public ReadOnly Property SkinName As String
+        Friend ReadOnly SkinName As String
     End Class
 
 End Namespace

@@ -36,7 +36,7 @@ Namespace DevExpress.XtraNavBar
             Me.Item = item
         End Sub
 
-        Public ReadOnly Property Item As NavBarItem
+        Friend ReadOnly Item As NavBarItem
     End Class
 
     Public Enum NavBarGroupStyle

@@ -24,7 +24,7 @@ Namespace DevExpress.XtraTab
         End Sub
 
         Public ReadOnly Property Page As XtraTabPage
-        Public ReadOnly Property PrevPage As XtraTabPage
+        Friend ReadOnly PrevPage As XtraTabPage
     End Class
 
     Public Delegate Sub TabPageChangedEventHandler(sender As Object, e As TabPageChangedEventArgs)
