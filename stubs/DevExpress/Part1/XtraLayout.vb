@@ -307,11 +307,17 @@ Namespace DevExpress.XtraLayout
         Friend Sub Arrange()
             If _initializing OrElse _root Is Nothing Then Return
             SuspendLayout()
-            For Each c In _added
-                Controls.Remove(c)
-                c.Dispose()
-            Next
+            ' The old captions may be the very control being clicked: they are let go once its event is over.
+            Dim old = _added.ToArray()
             _added.Clear()
+            For Each c In old
+                Controls.Remove(c)
+            Next
+            If IsHandleCreated Then
+                BeginInvoke(New MethodInvoker(Sub() Array.ForEach(old, Sub(c) c.Dispose())))
+            Else
+                Array.ForEach(old, Sub(c) c.Dispose())
+            End If
             Place(_root, True)
             For Each i In HiddenItems
                 Place(i, False)
