@@ -96,7 +96,13 @@ Namespace DevExpress.Utils
         Friend Sub ApplyTo(c As Control)
             If _font IsNot Nothing AndAlso Options.UseFont Then c.Font = _font
             If Not _foreColor.IsEmpty AndAlso Options.UseForeColor Then c.ForeColor = _foreColor
-            If Not _backColor.IsEmpty AndAlso Options.UseBackColor Then c.BackColor = _backColor
+            If Not _backColor.IsEmpty AndAlso Options.UseBackColor Then
+                Try
+                    c.BackColor = _backColor
+                Catch ex As ArgumentException
+                    ' A control that cannot be see-through keeps its own colour.
+                End Try
+            End If
         End Sub
 
         Friend Function ContentAlignment() As System.Drawing.ContentAlignment
@@ -178,8 +184,8 @@ Namespace DevExpress.Utils
             Me.Y = y
         End Sub
 
-        Public Property X As Single
-        Public Property Y As Single
+        Friend ReadOnly X As Single
+        Friend ReadOnly Y As Single
     End Class
 
     Public Class KeyShortcut
@@ -187,7 +193,7 @@ Namespace DevExpress.Utils
             Me.Key = key
         End Sub
 
-        Public ReadOnly Property Key As Keys
+        Friend ReadOnly Key As Keys
     End Class
 
     ' Images by index, with the names the designer gives them.
@@ -331,8 +337,8 @@ Namespace DevExpress.Utils
             Me.Text = text
         End Sub
 
-        Public ReadOnly Property [Object] As Object
-        Public ReadOnly Property Text As String
+        Friend ReadOnly [Object] As Object
+        Friend ReadOnly Text As String
     End Class
 
     Public Class SuperToolTip
