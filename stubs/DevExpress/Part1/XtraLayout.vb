@@ -6,13 +6,11 @@ Imports DevExpress.XtraLayout.Utils
 Namespace DevExpress.XtraLayout
 
     Public Enum SizeConstraintsType
-        [Default]
         [Custom]
         [SupportHorzAlignment]
     End Enum
 
     Public Enum TextAlignModeItem
-        [UseParentOptions]
         [CustomSize]
     End Enum
 
@@ -22,6 +20,7 @@ Namespace DevExpress.XtraLayout
 
         Private _visibility As LayoutVisibility = LayoutVisibility.Always
         Friend Owner As LayoutControl
+        Friend CaptionLabel As Label
 
         Public Sub New()
             AppearanceItemCaption = New AppearanceObject
@@ -43,7 +42,11 @@ Namespace DevExpress.XtraLayout
             End Get
             Set(value As String)
                 _text = If(value, "")
-                If Owner IsNot Nothing Then Owner.Arrange()
+                If CaptionLabel IsNot Nothing AndAlso Not CaptionLabel.IsDisposed AndAlso _text <> "" Then
+                    CaptionLabel.Text = _text
+                ElseIf Owner IsNot Nothing Then
+                    Owner.Arrange()
+                End If
             End Set
         End Property
 
@@ -99,8 +102,6 @@ Namespace DevExpress.XtraLayout
     ' A control with its caption.
     Public Class LayoutControlItem
         Inherits BaseLayoutItem
-
-        Friend CaptionLabel As Label
 
         Public Event Click As EventHandler
         Public Event DoubleClick As EventHandler
@@ -255,10 +256,15 @@ Namespace DevExpress.XtraLayout
         End Sub
 
         Private Sub RestoreLayout(x As XElement)
-            Dim items = AllItems(_root).Where(Function(i) Not String.IsNullOrEmpty(i.Name)).ToDictionary(Function(i) i.Name)
+            Dim items As New Dictionary(Of String, BaseLayoutItem)
+            For Each i In AllItems(_root)
+                If Not String.IsNullOrEmpty(i.Name) AndAlso Not items.ContainsKey(i.Name) Then items.Add(i.Name, i)
+            Next
+            ' A layout saved by other means has no such items and changes nothing.
             For Each e In x.Elements("Item")
                 Dim i As BaseLayoutItem = Nothing
-                If items.TryGetValue(CStr(e.Attribute("Name")), i) Then i.Visibility = CType([Enum].Parse(GetType(LayoutVisibility), CStr(e.Attribute("Visibility"))), LayoutVisibility)
+                Dim v As LayoutVisibility
+                If items.TryGetValue(If(CStr(e.Attribute("Name")), ""), i) AndAlso [Enum].TryParse(CStr(e.Attribute("Visibility")), v) Then i.Visibility = v
             Next
         End Sub
 

@@ -89,30 +89,39 @@ Namespace DevExpress.XtraScheduler
 
 #Region "Storage"
 
-    Public Class AppointmentCustomFieldMapping
+    ''' <summary>A custom field: its name and the data column it is read from.</summary>
+    Public MustInherit Class CustomFieldMapping
         Friend ReadOnly Name As String
         Friend ReadOnly Member As String
 
-        Public Sub New(name As String, member As String, valueType As FieldValueType)
+        Protected Sub New(name As String, member As String)
             Me.Name = name
             Me.Member = member
         End Sub
     End Class
 
-    Public Class ResourceCustomFieldMapping
-        Inherits AppointmentCustomFieldMapping
+    Public Class AppointmentCustomFieldMapping
+        Inherits CustomFieldMapping
 
         Public Sub New(name As String, member As String, valueType As FieldValueType)
-            MyBase.New(name, member, valueType)
+            MyBase.New(name, member)
+        End Sub
+    End Class
+
+    Public Class ResourceCustomFieldMapping
+        Inherits CustomFieldMapping
+
+        Public Sub New(name As String, member As String, valueType As FieldValueType)
+            MyBase.New(name, member)
         End Sub
     End Class
 
     ''' <summary>Data-bound items of a storage: a row of DataSource read through the mappings.</summary>
     Public MustInherit Class StorageItem
         Friend ReadOnly Row As DataRow
-        Private ReadOnly customMappings As List(Of AppointmentCustomFieldMapping)
+        Private ReadOnly customMappings As List(Of CustomFieldMapping)
 
-        Friend Sub New(row As DataRow, customMappings As List(Of AppointmentCustomFieldMapping))
+        Friend Sub New(row As DataRow, customMappings As List(Of CustomFieldMapping))
             Me.Row = row
             Me.customMappings = customMappings
         End Sub
@@ -226,7 +235,7 @@ Namespace DevExpress.XtraScheduler
         End Sub
 
         Public ReadOnly Property Mappings As New AppointmentMappings
-        Public ReadOnly Property CustomFieldMappings As New List(Of AppointmentCustomFieldMapping)
+        Public ReadOnly Property CustomFieldMappings As New List(Of CustomFieldMapping)
 
         Public Property DataSource As Object
             Get
@@ -252,7 +261,7 @@ Namespace DevExpress.XtraScheduler
         End Sub
 
         Public ReadOnly Property Mappings As New ResourceMappings
-        Public ReadOnly Property CustomFieldMappings As New List(Of AppointmentCustomFieldMapping)
+        Public ReadOnly Property CustomFieldMappings As New List(Of CustomFieldMapping)
 
         Public Property DataSource As Object
             Get
@@ -646,7 +655,7 @@ Namespace DevExpress.XtraScheduler
         Protected Overrides Sub OnDoubleClick(e As EventArgs)
             MyBase.OnDoubleClick(e)
             If selectedItems.Count > 0 Then
-                OpenAppointment(selectedItems(0))
+                If OptionsCustomization.AllowAppointmentEdit <> UsedAppointmentType.None Then OpenAppointment(selectedItems(0))
             ElseIf OptionsCustomization.AllowAppointmentCreate <> UsedAppointmentType.None Then
                 OpenAppointment(NewAppointment())
             End If
@@ -659,7 +668,6 @@ Namespace DevExpress.XtraScheduler
         End Function
 
         Private Sub OpenAppointment(a As Appointment)
-            If OptionsCustomization.AllowDisplayAppointmentForm = AllowDisplayAppointmentForm.Never AndAlso EditAppointmentFormShowingEvent Is Nothing Then Return
             RaiseEvent EditAppointmentFormShowing(Me, New AppointmentFormEventArgs(a))
         End Sub
 
@@ -752,20 +760,22 @@ Namespace DevExpress.XtraScheduler
             Public Property FirstVisibleResourceIndex As Integer
         End Class
 
+        ''' <summary>Start and Duration; End follows them (moving Start keeps the duration).</summary>
         Public Class TimeInterval
             Public Property Start As Date
-            Public Property [End] As Date
-
             Public Property Duration As TimeSpan
+
+            Public Property [End] As Date
                 Get
-                    Return [End] - Start
+                    Return If(Date.MaxValue - Start < Duration, Date.MaxValue, Start + Duration)
                 End Get
-                Set(value As TimeSpan)
-                    [End] = Start + value
+                Set(value As Date)
+                    Duration = value - Start
                 End Set
             End Property
         End Class
 
+        ''' <summary>Allow* values other than None (the program sets only None; -1 stands for "not restricted").</summary>
         Public Class CustomizationOptions
             Public Property AllowAppointmentCopy As UsedAppointmentType
             Public Property AllowAppointmentDelete As UsedAppointmentType
@@ -774,8 +784,8 @@ Namespace DevExpress.XtraScheduler
             Public Property AllowAppointmentMultiSelect As Boolean
             Public Property AllowAppointmentResize As UsedAppointmentType
             Public Property AllowAppointmentCreate As UsedAppointmentType = CType(-1, UsedAppointmentType)
-            Public Property AllowAppointmentEdit As UsedAppointmentType
-            Public Property AllowDisplayAppointmentForm As AllowDisplayAppointmentForm = CType(-1, AllowDisplayAppointmentForm)
+            Public Property AllowAppointmentEdit As UsedAppointmentType = CType(-1, UsedAppointmentType)
+            Public Property AllowDisplayAppointmentForm As AllowDisplayAppointmentForm
             Public Property AllowInplaceEditor As UsedAppointmentType
         End Class
 
