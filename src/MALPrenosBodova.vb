@@ -44,18 +44,24 @@ Public Class MALPrenosBodova
         Return k
     End Function
 
+    ''' <summary>Stanje bodova kontakta (StanjeBodova); 0 kad poziv ne uspije.</summary>
+    Friend Function Stanje(ByVal KontaktID As Integer) As Decimal
+        Try
+            Dim ws = Klijent()
+            Stanje = ws.StanjeBodova(gFirmaGUID, KontaktID)
+            ws.Close()
+        Catch ex As Exception
+            GlobalServiceMessage("MALPrenosBodova-StanjeBodova", ex.ToString)
+            Return 0
+        End Try
+    End Function
+
     Private Sub txtSaKartice_Validated(sender As Object, e As EventArgs) Handles txtSaKartice.Validated
         mySaKartice = NadjiKarticu(txtSaKartice.Text)
         myStanje = 0
         lblSaIme.Text = ""
         If String.IsNullOrEmpty(mySaKartice.brojKartice) Then Exit Sub
-        Try
-            Dim ws = Klijent()
-            myStanje = ws.StanjeBodova(gFirmaGUID, mySaKartice.kontaktID)
-            ws.Close()
-        Catch ex As Exception
-            GlobalServiceMessage("MALPrenosBodova-StanjeBodova", ex.ToString)
-        End Try
+        myStanje = Stanje(mySaKartice.kontaktID)
         lblSaIme.Text = mySaKartice.prezime & " " & mySaKartice.ime & " (" & FMDec(myStanje, 2) & ")"
     End Sub
 

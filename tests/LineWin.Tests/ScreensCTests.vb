@@ -1,0 +1,367 @@
+Imports System.IO
+Imports LineWin
+
+' The screens of issue 15, part C (hotel, customer club, real estate, POS), each through its own code against the
+' stand-in cloud server (stubs/CloudServer) on the address of app.config (127.0.0.1:8733). What a read gives back
+' is seeded as DataSet XML per operation family; saves go through the screen and are read back through it.
+Public Class ScreensCServer
+    Implements IDisposable
+
+    Public Const Firma As String = "7d0c4e1a92b34f6a8e5b1c2d3f4a5b6c"
+    Private ReadOnly server As CloudServer.Server
+    Private ReadOnly seed As String
+
+    Public Sub New()
+        seed = Path.Combine(Path.GetTempPath(), "scrC-" & Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(seed)
+        Sjeme("Arrival_Departure_Dnevnik", T("Dolasci", {"ObjekatID", "Gost"}, {"1", "Ana Anic"}))
+        Sjeme("Cleaning_Maintenance_Poruke_Nepotvrdjeno", T("Sobe", {"SOB_ID", "ObjekatID", "SOB_BROJ", "HCStatus"}, {5, "1", "105", 1}))
+        Sjeme("Statistika", T("Statistika", {"ObjekatID", "Nocenja"}, {"1", 12}))
+        Sjeme("Fakture", T("Izvor", {"ObjekatID", "Opis", "Iznos"}, {"1", "Nocenje 101", 80D}))
+        Sjeme("GrupeKartica", T("Grupe", {"MKG_ID", "MKG_NAZIV"}, {CShort(3), "Zlatna"}))
+        Sjeme("GrupuKartica", T("GrupaKartica", {"MKG_ID", "MKG_NAZIV"}, {CShort(3), "Zlatna"}),
+              T("VrsteKartica", {"MKV_GRUPA", "MKV_VRSTA"}, {CShort(3), CShort(1)}),
+              T("GrupePopusti", {"MKP_GRUPA", "MKP_POPUST"}, {CShort(3), 5D}))
+        Sjeme("BonitetnePeriode", T("Periodi", {"MBP_ID", "MBP_NAZIV"}, {1, "Prvi kvartal"}))
+        Sjeme("SpecijalneAkcije", T("Akcije", {"MKD_ID", "MKD_PRODAVNICA", "PRODAVNICA", "MKD_GRUPAARTIKALA", "GRUPAARTIKALA", "MKD_POPUST"}, {1, CShort(1), "", "10", "", 5D}))
+        Sjeme("StanjeBodova", T("Bodovi", {"KontaktID", "Bodovi"}, {4, 1D}, {4, 1D}, {4, 1D}))
+        Sjeme("PregledBodova", T("Promet", {"KontaktID", "MAL_BROJBODOVA"}, {4, 3D}))
+        Sjeme("Cijene", T("Cijene", {"CIJ_ID", "CIJ_CIJENA"}, {1, 0.5D}))
+        Sjeme("Eurostat", T("Ugovori", {"UG_ID", "UG_BROJ"}, {7, "U-7"}))
+        Sjeme("Statistika_Dob", T("Dobavljaci", {"Partner", "Iznos"}, {"Dobavljac d.o.o.", 1200D}))
+        Sjeme("POS_PregledSmjeneTouch", T("Smjena", {"RMZ_USERID", "KONOBAR", "IZNOS"}, {"U1", "", 10D}))
+        Sjeme("Dnevnik_KnjigaGostijuReport", T("Gosti", {"Gost", "Drzava"}, {"Ana Anic", "BiH"}))
+        Sjeme("Zurnal_Print", T("Zurnal", {"Z_ID", "ObjekatID", "Opis"}, {1, "1", "Boravak"}))
+        Sjeme("FrontDesk_VauchersPrint", T("Vaucheri", {"POSS_ID", "Gost"}, {9, "Ana Anic"}))
+        server = New CloudServer.Server(8733, seed, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+        modConstants.gFirmaGUID = Firma
+        modConstants.gHotel_ObjekatID = "1"
+        modConstants.gOnlineOffLine = 1
+        modMain.GetUser.Ime = "Ana"
+        modMain.GetUser.Prezime = "Anic"
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        server.Stop()
+        Directory.Delete(seed, True)
+    End Sub
+
+    ' A table whose column types follow the values of its first row.
+    Public Shared Function T(ByVal ime As String, ByVal kolone As String(), ByVal ParamArray redovi As Object()()) As DataTable
+        Dim dt As New DataTable(ime)
+        For i As Integer = 0 To kolone.Length - 1
+            dt.Columns.Add(kolone(i), redovi(0)(i).GetType())
+        Next
+        For Each r In redovi
+            dt.Rows.Add(r)
+        Next
+        Return dt
+    End Function
+
+    Private Sub Sjeme(ByVal porodica As String, ByVal ParamArray tabele As DataTable())
+        Dim ds As New DataSet(porodica)
+        For Each t In tabele
+            ds.Tables.Add(t)
+        Next
+        ds.WriteXml(Path.Combine(seed, porodica & ".xml"), XmlWriteMode.WriteSchema)
+    End Sub
+End Class
+
+<Collection("ScreensC")>
+Public Class ScreensCTests
+    Implements IClassFixture(Of ScreensCServer)
+
+    Public Sub New(ByVal server As ScreensCServer)
+    End Sub
+
+    Private Shared Function Tabela(ByVal grid As DevExpress.XtraGrid.GridControl) As DataTable
+        Return CType(grid.DataSource, DataTable)
+    End Function
+
+    <Fact>
+    Public Sub SobeTipoviFormSavesATypeAndListsIt()
+        Using f As New SobeTipoviForm
+            f.txtID.Text = "DBL" : f.txtNaziv.Text = "Dvokrevetna" : f.chkAktivno.Checked = True
+            Assert.True(f.Snimi())
+            Assert.Contains(Tabela(f.GControl).Rows.Cast(Of DataRow), Function(r) CStr(r(0)) = "DBL" AndAlso CStr(r(1)) = "Dvokrevetna")
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SobeKategorijeFormSavesACategoryAndListsIt()
+        Using f As New SobeKategorijeForm
+            f.txtID.Text = "LUX" : f.txtNaziv.Text = "Lux"
+            Assert.True(f.Snimi())
+            Assert.Contains(Tabela(f.GControl).Rows.Cast(Of DataRow), Function(r) CStr(r(0)) = "LUX")
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SobeFormSavesARoomOfTheHotelAndListsIt()
+        Using f As New SobeForm
+            f.txtBroj.Text = "101" : f.cboTip.EditValue = "DBL" : f.cboKat.EditValue = "LUX"
+            f.seKapacitet.EditValue = 2 : f.sePomocni.EditValue = 1 : f.seEtaza.EditValue = 1
+            Assert.True(f.Snimi())
+            Assert.Contains(Tabela(f.GControl).Rows.Cast(Of DataRow), Function(r) CStr(r("Broj")) = "101" AndAlso CStr(r("Tip")) = "DBL")
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SafeFormTakesADepositAndListsIt()
+        Using f As New SafeForm
+            f.txtPartner.Text = "P-7" : f.deDatumIn.EditValue = New Date(2026, 12, 1) : f.txtOpisIn.Text = "Sat"
+            Assert.True(f.Snimi())
+            Assert.Contains(Tabela(f.GControl).Rows.Cast(Of DataRow), Function(r) CStr(r("PartnerID")) = "P-7" AndAlso CStr(r("OpisIn")) = "Sat")
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ArrivalFormListsTheArrivalsOfThePeriod()
+        Using f As New ArrivalForm
+            f.MyPosiljalac = "Arrival"
+            f.cboODDatum.EditValue = New Date(2026, 12, 1) : f.cboDODatum.EditValue = New Date(2026, 12, 2)
+            f.PopulateGC()
+            Assert.Equal("Ana Anic", Tabela(f.GControl).Rows(0)("Gost"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CleaningListShowsTheRoomsOfTheHotel()
+        Using f As New CleaningList
+            f.MyPosiljalac = "Cleaning"
+            f.deDatum.EditValue = New Date(2026, 12, 1)
+            f.PopulateGrid()
+            Assert.Equal("105", Tabela(f.GControl).Rows(0)("SOB_BROJ"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CleaningMaintenenceFormLoadsTheStatusOfTheRoom()
+        Using f As New CleaningMaintenenceForm
+            f.MySobaID = 5
+            f.LoadFields()
+            Assert.Equal("105", f.lblSoba.Text)
+            Assert.Equal(1D, CDec(f.seHCStatus.EditValue))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub HotelStatistikaFormShowsTheStatisticsOfThePeriod()
+        Using f As New HotelStatistikaForm
+            f.deOdDatum.EditValue = New Date(2026, 12, 1) : f.deDoDatum.EditValue = New Date(2026, 12, 31)
+            f.PopulateGrid()
+            Assert.Equal(12, CInt(Tabela(f.GControl).Rows(0)("Nocenja")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub HotelFaktureFormListsWhatIsToBeInvoiced()
+        Using f As New HotelFaktureForm
+            f.PopulateGrid()
+            Assert.Equal("Nocenje 101", Tabela(f.GControl).Rows(0)("Opis"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MALGrupeKarticaListsTheGroupsAndLoadsOne()
+        Using f As New MALGrupeKartica
+            f.PopulateGrid()
+            Assert.Equal("Zlatna", Tabela(f.GCGrupe).Rows(0)("MKG_NAZIV"))
+            f.LoadGrupa(3)
+            Assert.Equal("Zlatna", f.txtNaziv.Text)
+            Assert.Equal(1, Tabela(f.GCVrste).Rows.Count)
+            Assert.Equal(5D, Tabela(f.GCPopusti).Rows(0)("MKP_POPUST"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MALBonitetniPeriodiListsThePeriods()
+        Using f As New MALBonitetniPeriodi
+            f.PopulateGrid()
+            Assert.Equal("Prvi kvartal", Tabela(f.GControl).Rows(0)("MBP_NAZIV"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MALSpecijaleAkcijeSavesAChangedPromotion()
+        classSklad.cacheSklad = ScreensCServer.T("tblSklad", {"SKL_ID", "SKL_NAZIV"}, {CShort(1), "Centar"})
+        classSklad.cacheSklad.PrimaryKey = {classSklad.cacheSklad.Columns(0)}
+        classArtikliKategorije.cacheGrupeArtikala = ScreensCServer.T("tblArtGrupe", {"AGP_ID", "AGP_NAZIV"}, {"10", "Pice"})
+        classArtikliKategorije.cacheGrupeArtikala.PrimaryKey = {classArtikliKategorije.cacheGrupeArtikala.Columns(0)}
+        Using f As New MALSpecijaleAkcije
+            f.PopulateGrid()
+            Dim t = Tabela(f.GControl)
+            Assert.Equal("Centar", t.Rows(0)("PRODAVNICA"))
+            t.Rows(0)("MKD_POPUST") = 7D
+            Assert.True(f.Snimi())
+            Assert.Equal(7D, Tabela(f.GControl).Rows(0)("MKD_POPUST"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MALKorisniciKarticaShowsThePointsOfTheMember()
+        Using f As New MALKorisniciKartica
+            f.PopulateGridCallback(ScreensCServer.T("Kontakti", {"KontaktID", "BrojKartice", "Ime", "Prezime"}, {4, "111", "Ana", "Anic"}), "")
+            f.GView.FocusedRowHandle = 0
+            f.Bodovi()
+            Assert.Contains("111", f.lblBodovi.Text)
+            Assert.Equal(3D, Tabela(f.GCBodovi).Rows(0)("MAL_BROJBODOVA"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MALPrenosBodovaReadsThePointsOfTheCard()
+        Using f As New MALPrenosBodova
+            Assert.Equal(3D, f.Stanje(4))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RealCijeneFormSavesAChangedPrice()
+        Using f As New RealCijeneForm
+            f.cboTip.EditValue = 0
+            f.PopulateGrid()
+            Tabela(f.GControl).Rows(0)("CIJ_CIJENA") = 0.75D
+            Assert.Equal(1, f.Snimi())
+            Assert.Equal(0.75D, Tabela(f.GControl).Rows(0)("CIJ_CIJENA"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RealEurostatFormListsTheContractsAndTheirIndexation()
+        Using f As New RealEurostatForm
+            f.PopulateUgovori()
+            Assert.Equal("U-7", Tabela(f.GCUgovori).Rows(0)("UG_BROJ"))
+            Assert.Equal(1, Tabela(f.GControl).Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RealPivotPartnerFormShowsTheSuppliers()
+        Using f As New RealPivotPartnerForm
+            f.MyPosiljalc = "Dobavljaci"
+            f.PopulateGrid()
+            Assert.Equal("Dobavljac d.o.o.", Tabela(f.GControl).Rows(0)("Partner"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub POSFormUpitnaSavesTheTillAndTellsItsCaller()
+        modConstants.gDTPosKasa = ScreensCServer.T("POSKasa", {"SPOS_KASA", "SPOS_SKLADISTE"}, {CShort(1), CShort(1)})
+        Dim javljeno As String = Nothing
+        Using f As New POSFormUpitna(POSFormUpitna.Pozivalac.POSForma, 1)
+            f.SetCallBack = New SetNapomeneDelegat(Sub(s) javljeno = s)
+            f.Snimi()
+        End Using
+        Assert.Equal("Parametri", javljeno)
+    End Sub
+
+    <Fact>
+    Public Sub POSFormAdminLoginHandsTheSignedInManagerBack()
+        Dim korisnik As classUser = Nothing
+        Dim poruka As String = Nothing
+        Using f As New POSFormAdminLogin
+            f.SetLogonCallback = New POSAdminLogonDelegat(Sub(u, s)
+                                                               korisnik = u
+                                                               poruka = s
+                                                           End Sub)
+            f.txtKorisnik.Text = "admin" : f.txtLozinka.Text = "admin123"
+            Assert.True(f.Prijava())
+        End Using
+        Assert.Equal("", poruka)
+        Assert.Equal("Ana", korisnik.Ime)
+    End Sub
+
+    <Fact>
+    Public Sub NemaArtiklaFrmClosesWithOK()
+        Using f As New NemaArtiklaFrm
+            f.Show()
+            Assert.Same(f.btnOK, f.AcceptButton)
+            Assert.Equal(DialogResult.OK, f.btnOK.DialogResult)
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PotrosackaKarticaPregledPaysTheBillWithPoints()
+        Dim placeno As Decimal = 0
+        Dim k As New KontaktStruktura With {.kontaktID = 4, .brojKartice = "111"}
+        Using f As New PotrosackaKarticaPregled
+            f.myKont = k
+            f.vrstaKartice = 1
+            f.totalRacuna = 2D
+            f.KoristenjeBodovaCallback = New SetDecimalDelegat(Sub(d) placeno = d)
+            f.UcitajStanje()
+            Assert.Equal(1, Tabela(f.GControl).Rows.Count)
+            Assert.True(f.Iskoristi())
+        End Using
+        Assert.Equal(2D, placeno)
+    End Sub
+
+    <Fact>
+    Public Sub TouchStoloviFormHandsThePickedTableBack()
+        Dim sto As Integer = 0
+        Using f As New TouchStoloviForm
+            f.SetStoCallback = Sub(s) sto = s
+            f.seSto.EditValue = 12
+            Assert.True(f.Odaberi())
+            Assert.Equal(DialogResult.OK, f.DialogResult)
+        End Using
+        Assert.Equal(12, sto)
+    End Sub
+
+    <Fact>
+    Public Sub TouchPOSAdminFormShowsTheShiftWithItsWaiters()
+        If Not modMain.mColUsers.Contains("U1") Then modMain.mColUsers.Add(New classUser With {.Ime = "Ana", .Prezime = "Anic"}, "U1")
+        Using f As New TouchPOSAdminForm
+            f.trenutnaSmjena = 1
+            f.PregledSmjene()
+            Assert.Equal("Ana Anic", Tabela(f.GControl).Rows(0)("KONOBAR"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub XKeyBoardFormSendsTheKeyToItsCaller()
+        Dim tipka As String = Nothing
+        Using f As New xKeyBoardForm
+            f.SetTipkuCallBack = New SetNapomeneDelegat(Sub(s) tipka = s)
+            f.Pritisni("A")
+        End Using
+        Assert.Equal("A", tipka)
+    End Sub
+
+    <Fact>
+    Public Sub KategorijeDrvoFormHangsTheGroupsUnderTheirCategories()
+        classArtikliKategorije.cacheGrupeArtikala = ScreensCServer.T("tblArtGrupe", {"AGP_ID", "AGP_NAZIV", "AGP_KATEGORIJA", "AGP_AKTIVNO"}, {"10", "Pice", "Sank", 1}, {"11", "Kafa", "Sank", 1})
+        Using f As New KategorijeDrvoForm
+            f.PopulateTree()
+            Assert.Equal(1, f.tvKategorije.Nodes.Count)
+            Assert.Equal(2, f.tvKategorije.Nodes("Sank").Nodes.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub HKnjigaGostijuReportHasAColumnPerFieldOfTheAnswer()
+        Using r As New H_KnjigaGostijuReport(New Date(2026, 1, 1), New Date(2026, 12, 31), 2)
+            Assert.Equal("Gosti", r.DataMember)
+            Assert.Equal(2, CType(r.tblHeader.Rows(0), DevExpress.XtraReports.UI.XRTableRow).Cells.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub HotelZurnalReportReadsTheJournalOfTheDay()
+        Using r As New HotelZurnalReport(New Date(2026, 12, 1), -1)
+            Assert.Equal("Zurnal", r.DataMember)
+            Assert.Equal(1, CType(r.DataSource, DataSet).Tables("Zurnal").Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub VauchersReportReadsTheVouchersOfTheStay()
+        Using r As New VauchersReport(9)
+            Assert.Equal("Ana Anic", CType(r.DataSource, DataSet).Tables("Vaucheri").Rows(0)("Gost"))
+        End Using
+    End Sub
+
+End Class
