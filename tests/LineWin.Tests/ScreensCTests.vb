@@ -61,8 +61,8 @@ Public Class ScreensCServer
 
     Private Sub Sjeme(ByVal porodica As String, ByVal ParamArray tabele As DataTable())
         Dim ds As New DataSet(porodica)
-        For Each t In tabele
-            ds.Tables.Add(t)
+        For Each tabela In tabele
+            ds.Tables.Add(tabela)
         Next
         ds.WriteXml(Path.Combine(seed, porodica & ".xml"), XmlWriteMode.WriteSchema)
     End Sub
@@ -191,9 +191,9 @@ Public Class ScreensCTests
         classArtikliKategorije.cacheGrupeArtikala.PrimaryKey = {classArtikliKategorije.cacheGrupeArtikala.Columns(0)}
         Using f As New MALSpecijaleAkcije
             f.PopulateGrid()
-            Dim t = Tabela(f.GControl)
-            Assert.Equal("Centar", t.Rows(0)("PRODAVNICA"))
-            t.Rows(0)("MKD_POPUST") = 7D
+            Dim akcije As DataTable = Tabela(f.GControl)
+            Assert.Equal("Centar", akcije.Rows(0)("PRODAVNICA"))
+            akcije.Rows(0)("MKD_POPUST") = 7D
             Assert.True(f.Snimi())
             Assert.Equal(7D, Tabela(f.GControl).Rows(0)("MKD_POPUST"))
         End Using
@@ -278,7 +278,7 @@ Public Class ScreensCTests
         Using f As New NemaArtiklaFrm
             f.Show()
             Assert.Same(f.btnOK, f.AcceptButton)
-            Assert.Equal(DialogResult.OK, f.btnOK.DialogResult)
+            Assert.Equal(System.Windows.Forms.DialogResult.OK, f.btnOK.DialogResult)
             f.Close()
         End Using
     End Sub
@@ -306,7 +306,7 @@ Public Class ScreensCTests
             f.SetStoCallback = Sub(s) sto = s
             f.seSto.EditValue = 12
             Assert.True(f.Odaberi())
-            Assert.Equal(DialogResult.OK, f.DialogResult)
+            Assert.Equal(System.Windows.Forms.DialogResult.OK, f.DialogResult)
         End Using
         Assert.Equal(12, sto)
     End Sub
