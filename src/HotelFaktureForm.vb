@@ -3,7 +3,8 @@ Imports System.ServiceModel
 ''' <summary>
 ''' Kreiranje fakture iz hotela gHotel_ObjekatID: izvor (stavke za fakturisanje) kroz
 ''' Fakture_PopulateGridSource, saldo kupca kroz Fakture_GetSaldo, faktura od izabranih stavki
-''' za kupca kroz Fakture_NovaFaktura na skladistu objekta (gHotel_SkladisteID, gHotel_SkladisteMiniID).
+''' za kupca kroz Fakture_NovaFaktura na skladistu objekta (gHotel_SkladisteID, gHotel_SkladisteMiniID),
+''' kao faktura vrste tog skladista.
 ''' </summary>
 Public Class HotelFaktureForm
     Private dsMain As New DataSet
@@ -70,12 +71,16 @@ Public Class HotelFaktureForm
         Next
         If dt.Rows.Count = 0 Then Return 0
         StaDS.Tables.Add(dt)
+        ' The invoice is of the kind of the hotel's warehouse: VD 21 wholesale, 22 retail (20 + VS).
+        Dim VS As Short = VrsteSkladista.MaloprodajnoSkladiste
+        Dim drSklad As DataRow = classSklad.cacheSklad.Rows.Find(CShort(NullToNula(gHotel_SkladisteID)))
+        If drSklad IsNot Nothing Then VS = CShort(drSklad("SKL_VRSTA_SKLADISTA"))
         Dim sMessage As String = ""
         Dim ID As Integer
         Try
             Dim xws = Klijent()
             ID = xws.Fakture_NovaFaktura(gFirmaGUID, gHotel_ObjekatID, CInt(NullToNula(gHotel_SkladisteID)), CInt(NullToNula(gHotel_SkladisteMiniID)),
-                                         VrsteSkladista.MaloprodajnoSkladiste, VrsteDokumenata.RobnoMaterijalniDokumenti, "", StaDS, New DataSet, txtKupac.Text.Trim, "", txtKupac.Text.Trim,
+                                         VS, CShort(20 + VS), "", StaDS, New DataSet, txtKupac.Text.Trim, "", txtKupac.Text.Trim,
                                          CDate(deDPO.EditValue), 0, 0, sMessage)
             xws.Close()
         Catch ex As Exception

@@ -65,6 +65,13 @@ Public Class POSFormUpitna
             rk.SetValue("ELPOSKasa", CShort(NullToNula(seKasa.EditValue)).ToString)
         End Using
         InicijalizacijaPosKase()
+        ' A till the service does not know yet starts as one row of its store and number.
+        If gDTPosKasa IsNot Nothing AndAlso gDTPosKasa.Rows.Count = 0 AndAlso gDTPosKasa.Columns.Contains("SPOS_KASA") AndAlso gDTPosKasa.Columns.Contains("SPOS_SKLADISTE") Then
+            Dim Red As DataRow = gDTPosKasa.NewRow
+            Red("SPOS_SKLADISTE") = CShort(NullToNula(seProdavnica.EditValue))
+            Red("SPOS_KASA") = CShort(NullToNula(seKasa.EditValue))
+            gDTPosKasa.Rows.Add(Red)
+        End If
         PrikaziKasu()
     End Sub
 
