@@ -90,7 +90,6 @@ Public Class MALKorisniciKartica
             Return False
         End If
         dtMain.Rows.Remove(Red)
-        dtMain.AcceptChanges()
         Return True
     End Function
 
