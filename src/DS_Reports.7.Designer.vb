@@ -7,6 +7,76 @@ Option Explicit On
 Partial Public Class DS_Reports
     Inherits Global.System.Data.DataSet
 
+    ' The data set's own part: its tables, made with it.
+
+    Private tableRAD1 As RAD1DataTable
+
+    Private tableRAD1G As RAD1GDataTable
+
+    Private tableKartonZaposlenog_DT As KartonZaposlenog_DTDataTable
+
+    Private tableDTTender As DTTenderDataTable
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public Sub New()
+        MyBase.New
+        Me.DataSetName = "DS_Reports"
+        Me.tableRAD1 = New RAD1DataTable()
+        MyBase.Tables.Add(Me.tableRAD1)
+        Me.tableRAD1G = New RAD1GDataTable()
+        MyBase.Tables.Add(Me.tableRAD1G)
+        Me.tableKartonZaposlenog_DT = New KartonZaposlenog_DTDataTable()
+        MyBase.Tables.Add(Me.tableKartonZaposlenog_DT)
+        Me.tableDTTender = New DTTenderDataTable()
+        MyBase.Tables.Add(Me.tableDTTender)
+    End Sub
+
+    Public ReadOnly Property RAD1() As RAD1DataTable
+        Get
+            Return Me.tableRAD1
+        End Get
+    End Property
+
+    Public ReadOnly Property RAD1G() As RAD1GDataTable
+        Get
+            Return Me.tableRAD1G
+        End Get
+    End Property
+
+    Public ReadOnly Property KartonZaposlenog_DT() As KartonZaposlenog_DTDataTable
+        Get
+            Return Me.tableKartonZaposlenog_DT
+        End Get
+    End Property
+
+    Public ReadOnly Property DTTender() As DTTenderDataTable
+        Get
+            Return Me.tableDTTender
+        End Get
+    End Property
+
+    Partial Public Class RAD1DataTable
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "RAD1"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+    End Class
+
+    Partial Public Class KartonZaposlenog_DTDataTable
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "KartonZaposlenog_DT"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+    End Class
+
     Partial Public Class RAD1DataTable
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property OBRJEDColumn() As Global.System.Data.DataColumn

@@ -7,6 +7,45 @@ Option Explicit On
 Partial Public Class DS_VozilaReport
     Inherits Global.System.Data.DataSet
 
+    ' The data set's own part: its tables, made with it.
+
+    Private tableDT_TUS As DT_TUSDataTable
+
+    Private tableDT_RadniNalog As DT_RadniNalogDataTable
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public Sub New()
+        MyBase.New
+        Me.DataSetName = "DS_VozilaReport"
+        Me.tableDT_TUS = New DT_TUSDataTable()
+        MyBase.Tables.Add(Me.tableDT_TUS)
+        Me.tableDT_RadniNalog = New DT_RadniNalogDataTable()
+        MyBase.Tables.Add(Me.tableDT_RadniNalog)
+    End Sub
+
+    Public ReadOnly Property DT_TUS() As DT_TUSDataTable
+        Get
+            Return Me.tableDT_TUS
+        End Get
+    End Property
+
+    Public ReadOnly Property DT_RadniNalog() As DT_RadniNalogDataTable
+        Get
+            Return Me.tableDT_RadniNalog
+        End Get
+    End Property
+
+    Partial Public Class DT_RadniNalogDataTable
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "DT_RadniNalog"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+    End Class
+
     Partial Public Class DT_RadniNalogDataTable
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property PARTNEROPISColumn() As Global.System.Data.DataColumn

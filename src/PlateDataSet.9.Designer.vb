@@ -7,6 +7,118 @@ Option Explicit On
 Partial Public Class PlateDataSet
     Inherits Global.System.Data.DataSet
 
+    ' The data set's own part: its tables, made with it.
+
+    Private tableSpecifikacijaFBiH As SpecifikacijaFBiHDataTable
+
+    Private tableMIP1023 As MIP1023DataTable
+
+    Private tablePlatnaLista As PlatnaListaDataTable
+
+    Private tableUgovorOD As UgovorODDataTable
+
+    Private tableUgovoriODGod As UgovoriODGodDataTable
+
+    Private tableDTObrazacPP812 As DTObrazacPP812DataTable
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public Sub New()
+        MyBase.New
+        Me.DataSetName = "PlateDataSet"
+        Me.tableSpecifikacijaFBiH = New SpecifikacijaFBiHDataTable()
+        MyBase.Tables.Add(Me.tableSpecifikacijaFBiH)
+        Me.tableMIP1023 = New MIP1023DataTable()
+        MyBase.Tables.Add(Me.tableMIP1023)
+        Me.tablePlatnaLista = New PlatnaListaDataTable()
+        MyBase.Tables.Add(Me.tablePlatnaLista)
+        Me.tableUgovorOD = New UgovorODDataTable()
+        MyBase.Tables.Add(Me.tableUgovorOD)
+        Me.tableUgovoriODGod = New UgovoriODGodDataTable()
+        MyBase.Tables.Add(Me.tableUgovoriODGod)
+        Me.tableDTObrazacPP812 = New DTObrazacPP812DataTable()
+        MyBase.Tables.Add(Me.tableDTObrazacPP812)
+    End Sub
+
+    Public ReadOnly Property SpecifikacijaFBiH() As SpecifikacijaFBiHDataTable
+        Get
+            Return Me.tableSpecifikacijaFBiH
+        End Get
+    End Property
+
+    Public ReadOnly Property MIP1023() As MIP1023DataTable
+        Get
+            Return Me.tableMIP1023
+        End Get
+    End Property
+
+    Public ReadOnly Property PlatnaLista() As PlatnaListaDataTable
+        Get
+            Return Me.tablePlatnaLista
+        End Get
+    End Property
+
+    Public ReadOnly Property UgovorOD() As UgovorODDataTable
+        Get
+            Return Me.tableUgovorOD
+        End Get
+    End Property
+
+    Public ReadOnly Property UgovoriODGod() As UgovoriODGodDataTable
+        Get
+            Return Me.tableUgovoriODGod
+        End Get
+    End Property
+
+    Public ReadOnly Property DTObrazacPP812() As DTObrazacPP812DataTable
+        Get
+            Return Me.tableDTObrazacPP812
+        End Get
+    End Property
+
+    Partial Public Class SpecifikacijaFBiHDataTable
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "SpecifikacijaFBiH"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+    End Class
+
+    Partial Public Class MIP1023DataTable
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "MIP1023"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+    End Class
+
+    Partial Public Class UgovorODDataTable
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "UgovorOD"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+    End Class
+
+    Partial Public Class DTObrazacPP812DataTable
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "DTObrazacPP812"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+    End Class
+
     Partial Public Class SpecifikacijaFBiHDataTable
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property PLZ_IDColumn() As Global.System.Data.DataColumn

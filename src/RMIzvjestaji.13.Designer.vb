@@ -7,6 +7,222 @@ Option Explicit On
 Partial Public Class RMIzvjestaji
     Inherits Global.System.Data.DataSet
 
+    ' The data set's own part: its tables, made with it.
+
+    Private tableFaktura As FakturaDataTable
+
+    Private tableGarancija As GarancijaDataTable
+
+    Private tableBrutoBilans As BrutoBilansDataTable
+
+    Private tablePrometFakturaDT As PrometFakturaDTDataTable
+
+    Private tableRobnoTablica As RobnoTablicaDataTable
+
+    Private tablePrijenosnice As PrijenosniceDataTable
+
+    Private tableRazduzniList As RazduzniListDataTable
+
+    Private tableUpravitelj As UpraviteljDataTable
+
+    Private tableRNServisa As RNServisaDataTable
+
+    Private tableeKUF As eKUFDataTable
+
+    Private tableZahjtevZaOvjeravanjeDT As ZahjtevZaOvjeravanjeDTDataTable
+
+    Private tablePolitikeDT As PolitikeDTDataTable
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public Sub New()
+        MyBase.New
+        Me.DataSetName = "RMIzvjestaji"
+        Me.tableFaktura = New FakturaDataTable()
+        MyBase.Tables.Add(Me.tableFaktura)
+        Me.tableGarancija = New GarancijaDataTable()
+        MyBase.Tables.Add(Me.tableGarancija)
+        Me.tableBrutoBilans = New BrutoBilansDataTable()
+        MyBase.Tables.Add(Me.tableBrutoBilans)
+        Me.tablePrometFakturaDT = New PrometFakturaDTDataTable()
+        MyBase.Tables.Add(Me.tablePrometFakturaDT)
+        Me.tableRobnoTablica = New RobnoTablicaDataTable()
+        MyBase.Tables.Add(Me.tableRobnoTablica)
+        Me.tablePrijenosnice = New PrijenosniceDataTable()
+        MyBase.Tables.Add(Me.tablePrijenosnice)
+        Me.tableRazduzniList = New RazduzniListDataTable()
+        MyBase.Tables.Add(Me.tableRazduzniList)
+        Me.tableUpravitelj = New UpraviteljDataTable()
+        MyBase.Tables.Add(Me.tableUpravitelj)
+        Me.tableRNServisa = New RNServisaDataTable()
+        MyBase.Tables.Add(Me.tableRNServisa)
+        Me.tableeKUF = New eKUFDataTable()
+        MyBase.Tables.Add(Me.tableeKUF)
+        Me.tableZahjtevZaOvjeravanjeDT = New ZahjtevZaOvjeravanjeDTDataTable()
+        MyBase.Tables.Add(Me.tableZahjtevZaOvjeravanjeDT)
+        Me.tablePolitikeDT = New PolitikeDTDataTable()
+        MyBase.Tables.Add(Me.tablePolitikeDT)
+    End Sub
+
+    Public ReadOnly Property Faktura() As FakturaDataTable
+        Get
+            Return Me.tableFaktura
+        End Get
+    End Property
+
+    Public ReadOnly Property Garancija() As GarancijaDataTable
+        Get
+            Return Me.tableGarancija
+        End Get
+    End Property
+
+    Public ReadOnly Property BrutoBilans() As BrutoBilansDataTable
+        Get
+            Return Me.tableBrutoBilans
+        End Get
+    End Property
+
+    Public ReadOnly Property PrometFakturaDT() As PrometFakturaDTDataTable
+        Get
+            Return Me.tablePrometFakturaDT
+        End Get
+    End Property
+
+    Public ReadOnly Property RobnoTablica() As RobnoTablicaDataTable
+        Get
+            Return Me.tableRobnoTablica
+        End Get
+    End Property
+
+    Public ReadOnly Property Prijenosnice() As PrijenosniceDataTable
+        Get
+            Return Me.tablePrijenosnice
+        End Get
+    End Property
+
+    Public ReadOnly Property RazduzniList() As RazduzniListDataTable
+        Get
+            Return Me.tableRazduzniList
+        End Get
+    End Property
+
+    Public ReadOnly Property Upravitelj() As UpraviteljDataTable
+        Get
+            Return Me.tableUpravitelj
+        End Get
+    End Property
+
+    Public ReadOnly Property RNServisa() As RNServisaDataTable
+        Get
+            Return Me.tableRNServisa
+        End Get
+    End Property
+
+    Public ReadOnly Property eKUF() As eKUFDataTable
+        Get
+            Return Me.tableeKUF
+        End Get
+    End Property
+
+    Public ReadOnly Property ZahjtevZaOvjeravanjeDT() As ZahjtevZaOvjeravanjeDTDataTable
+        Get
+            Return Me.tableZahjtevZaOvjeravanjeDT
+        End Get
+    End Property
+
+    Public ReadOnly Property PolitikeDT() As PolitikeDTDataTable
+        Get
+            Return Me.tablePolitikeDT
+        End Get
+    End Property
+
+    Partial Public Class FakturaDataTable
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Faktura"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+    End Class
+
+    Partial Public Class BrutoBilansDataTable
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "BrutoBilans"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+    End Class
+
+    Partial Public Class PrometFakturaDTDataTable
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "PrometFakturaDT"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+    End Class
+
+    Partial Public Class RobnoTablicaDataTable
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "RobnoTablica"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+    End Class
+
+    Partial Public Class PrijenosniceDataTable
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Prijenosnice"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+    End Class
+
+    Partial Public Class UpraviteljDataTable
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Upravitelj"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+    End Class
+
+    Partial Public Class eKUFDataTable
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "eKUF"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+    End Class
+
+    Partial Public Class ZahjtevZaOvjeravanjeDTDataTable
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "ZahjtevZaOvjeravanjeDT"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+    End Class
+
     Partial Public Class FakturaDataTable
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property FAZIDColumn() As Global.System.Data.DataColumn

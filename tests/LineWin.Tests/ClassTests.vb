@@ -83,6 +83,18 @@ Public Class ClassTests
         Assert.Equal(2, dt.Select(RowFilterGodina("GKM_DATNALOG", 2024)).Length)
     End Sub
 
+    <Fact>
+    Public Sub TypedReportDataSetsComeWithTheirTablesAndTypedRows()
+        Dim ds As New RMIzvjestaji()
+        Assert.True(ds.Tables.Contains("Faktura"))
+        Assert.True(ds.Tables.Contains("Garancija"))
+        Dim red As RMIzvjestaji.FakturaRow = CType(ds.Tables("Faktura").NewRow(), RMIzvjestaji.FakturaRow)
+        red.DOK = "F-1"
+        ds.Tables("Faktura").Rows.Add(red)
+        Assert.Equal("F-1", ds.Tables("Faktura").Rows(0)("DOK"))
+        Assert.True(New DS_UCD().Tables.Contains("DTSpedicija"))
+    End Sub
+
 #If ISSUE8_CLASSES Then
     ' These need classes that are still on src/NotYetBuilt.props (they wait for the modules and the
     ' DevExpress stand-in); define ISSUE8_CLASSES once classSklad and classPartneri are in the
