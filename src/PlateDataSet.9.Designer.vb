@@ -21,6 +21,8 @@ Partial Public Class PlateDataSet
 
     Private tableDTObrazacPP812 As DTObrazacPP812DataTable
 
+    Private tableDTEvidencijaNova As DTEvidencijaNovaDataTable
+
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Public Sub New()
         MyBase.New
@@ -37,6 +39,8 @@ Partial Public Class PlateDataSet
         MyBase.Tables.Add(Me.tableUgovoriODGod)
         Me.tableDTObrazacPP812 = New DTObrazacPP812DataTable()
         MyBase.Tables.Add(Me.tableDTObrazacPP812)
+        Me.tableDTEvidencijaNova = New DTEvidencijaNovaDataTable()
+        MyBase.Tables.Add(Me.tableDTEvidencijaNova)
     End Sub
 
     Public ReadOnly Property SpecifikacijaFBiH() As SpecifikacijaFBiHDataTable
@@ -75,6 +79,12 @@ Partial Public Class PlateDataSet
         End Get
     End Property
 
+    Public ReadOnly Property DTEvidencijaNova() As DTEvidencijaNovaDataTable
+        Get
+            Return Me.tableDTEvidencijaNova
+        End Get
+    End Property
+
     Partial Public Class SpecifikacijaFBiHDataTable
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New()
@@ -108,11 +118,11 @@ Partial Public Class PlateDataSet
         End Sub
     End Class
 
-    Partial Public Class DTObrazacPP812DataTable
+    Partial Public Class DTEvidencijaNovaDataTable
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New()
             MyBase.New
-            Me.TableName = "DTObrazacPP812"
+            Me.TableName = "DTEvidencijaNova"
             Me.BeginInit
             Me.InitClass
             Me.EndInit
@@ -6410,73 +6420,6 @@ Partial Public Class PlateDataSet
         End Property
     End Class
 
-    Partial Public Class DTObrazacPP812DataTable
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property RBRColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnRBR
-            End Get
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property JMBGColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnJMBG
-            End Get
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property IMEColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnIME
-            End Get
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property DATUMColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDATUM
-            End Get
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property UGOVORColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnUGOVOR
-            End Get
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property NETOColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNETO
-            End Get
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property DOPRINOSIColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDOPRINOSI
-            End Get
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property BRUTOColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnBRUTO
-            End Get
-        End Property
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property GRUPAColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnGRUPA
-            End Get
-        End Property
-
-        Public Event DTObrazacPP812RowChanging As DTObrazacPP812RowChangeEventHandler
-    End Class
-
     Public Delegate Sub DTObrazacPP812RowChangeEventHandler(ByVal sender As Object, ByVal e As DTObrazacPP812RowChangeEvent)
 
     Partial Public Class DTObrazacPP812Row
@@ -6720,6 +6663,791 @@ Partial Public Class PlateDataSet
         End Sub
 
         Public ReadOnly Property Row() As DTObrazacPP812Row
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    Partial Public Class DTEvidencijaNovaDataTable
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MJESECColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMJESEC
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property GODINAColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGODINA
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DIOColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDIO
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property IMEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIME
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property RBRColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRBR
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DATUMColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDATUM
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property POCETAKColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPOCETAK
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ZAVRSETAKColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZAVRSETAK
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PREKIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPREKID
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property UKUPNOColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUKUPNO
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TERENSKIColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTERENSKI
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PRIPRAVNOSTColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPRIPRAVNOST
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NEPRISUSTVOColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNEPRISUSTVO
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property OSTALIColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOSTALI
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SATIColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSATI
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property RADNIKColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRADNIK
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property N11Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnN11
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property N12Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnN12
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property N13Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnN13
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property N14Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnN14
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property N15Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnN15
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property N16Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnN16
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property N17Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnN17
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property N18Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnN18
+            End Get
+        End Property
+    End Class
+
+    Public Delegate Sub DTEvidencijaNovaRowChangeEventHandler(ByVal sender As Object, ByVal e As DTEvidencijaNovaRowChangeEvent)
+
+    Partial Public Class DTEvidencijaNovaRow
+        Inherits Global.System.Data.DataRow
+        Private tableDTEvidencijaNova As DTEvidencijaNovaDataTable
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableDTEvidencijaNova = CType(Me.Table,DTEvidencijaNovaDataTable)
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property MJESEC() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTEvidencijaNova.MJESECColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MJESEC' in table 'DTEvidencijaNova' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTEvidencijaNova.MJESECColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsMJESECNull() As Boolean
+            Return Me.IsNull(Me.tableDTEvidencijaNova.MJESECColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetMJESECNull()
+            Me(Me.tableDTEvidencijaNova.MJESECColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property GODINA() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTEvidencijaNova.GODINAColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'GODINA' in table 'DTEvidencijaNova' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTEvidencijaNova.GODINAColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsGODINANull() As Boolean
+            Return Me.IsNull(Me.tableDTEvidencijaNova.GODINAColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetGODINANull()
+            Me(Me.tableDTEvidencijaNova.GODINAColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property DIO() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTEvidencijaNova.DIOColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DIO' in table 'DTEvidencijaNova' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTEvidencijaNova.DIOColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsDIONull() As Boolean
+            Return Me.IsNull(Me.tableDTEvidencijaNova.DIOColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetDIONull()
+            Me(Me.tableDTEvidencijaNova.DIOColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property IME() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTEvidencijaNova.IMEColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'IME' in table 'DTEvidencijaNova' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTEvidencijaNova.IMEColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsIMENull() As Boolean
+            Return Me.IsNull(Me.tableDTEvidencijaNova.IMEColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetIMENull()
+            Me(Me.tableDTEvidencijaNova.IMEColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property RBR() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTEvidencijaNova.RBRColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RBR' in table 'DTEvidencijaNova' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTEvidencijaNova.RBRColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsRBRNull() As Boolean
+            Return Me.IsNull(Me.tableDTEvidencijaNova.RBRColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetRBRNull()
+            Me(Me.tableDTEvidencijaNova.RBRColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property DATUM() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTEvidencijaNova.DATUMColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DATUM' in table 'DTEvidencijaNova' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTEvidencijaNova.DATUMColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsDATUMNull() As Boolean
+            Return Me.IsNull(Me.tableDTEvidencijaNova.DATUMColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetDATUMNull()
+            Me(Me.tableDTEvidencijaNova.DATUMColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property POCETAK() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTEvidencijaNova.POCETAKColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'POCETAK' in table 'DTEvidencijaNova' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTEvidencijaNova.POCETAKColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPOCETAKNull() As Boolean
+            Return Me.IsNull(Me.tableDTEvidencijaNova.POCETAKColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPOCETAKNull()
+            Me(Me.tableDTEvidencijaNova.POCETAKColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ZAVRSETAK() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTEvidencijaNova.ZAVRSETAKColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ZAVRSETAK' in table 'DTEvidencijaNova' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTEvidencijaNova.ZAVRSETAKColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsZAVRSETAKNull() As Boolean
+            Return Me.IsNull(Me.tableDTEvidencijaNova.ZAVRSETAKColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetZAVRSETAKNull()
+            Me(Me.tableDTEvidencijaNova.ZAVRSETAKColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PREKID() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTEvidencijaNova.PREKIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PREKID' in table 'DTEvidencijaNova' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTEvidencijaNova.PREKIDColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPREKIDNull() As Boolean
+            Return Me.IsNull(Me.tableDTEvidencijaNova.PREKIDColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPREKIDNull()
+            Me(Me.tableDTEvidencijaNova.PREKIDColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property UKUPNO() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTEvidencijaNova.UKUPNOColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UKUPNO' in table 'DTEvidencijaNova' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTEvidencijaNova.UKUPNOColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsUKUPNONull() As Boolean
+            Return Me.IsNull(Me.tableDTEvidencijaNova.UKUPNOColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetUKUPNONull()
+            Me(Me.tableDTEvidencijaNova.UKUPNOColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property TERENSKI() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTEvidencijaNova.TERENSKIColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TERENSKI' in table 'DTEvidencijaNova' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTEvidencijaNova.TERENSKIColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsTERENSKINull() As Boolean
+            Return Me.IsNull(Me.tableDTEvidencijaNova.TERENSKIColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetTERENSKINull()
+            Me(Me.tableDTEvidencijaNova.TERENSKIColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PRIPRAVNOST() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTEvidencijaNova.PRIPRAVNOSTColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PRIPRAVNOST' in table 'DTEvidencijaNova' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTEvidencijaNova.PRIPRAVNOSTColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPRIPRAVNOSTNull() As Boolean
+            Return Me.IsNull(Me.tableDTEvidencijaNova.PRIPRAVNOSTColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPRIPRAVNOSTNull()
+            Me(Me.tableDTEvidencijaNova.PRIPRAVNOSTColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property NEPRISUSTVO() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTEvidencijaNova.NEPRISUSTVOColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NEPRISUSTVO' in table 'DTEvidencijaNova' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTEvidencijaNova.NEPRISUSTVOColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsNEPRISUSTVONull() As Boolean
+            Return Me.IsNull(Me.tableDTEvidencijaNova.NEPRISUSTVOColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetNEPRISUSTVONull()
+            Me(Me.tableDTEvidencijaNova.NEPRISUSTVOColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property OSTALI() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTEvidencijaNova.OSTALIColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OSTALI' in table 'DTEvidencijaNova' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTEvidencijaNova.OSTALIColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsOSTALINull() As Boolean
+            Return Me.IsNull(Me.tableDTEvidencijaNova.OSTALIColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetOSTALINull()
+            Me(Me.tableDTEvidencijaNova.OSTALIColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property SATI() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTEvidencijaNova.SATIColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SATI' in table 'DTEvidencijaNova' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTEvidencijaNova.SATIColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsSATINull() As Boolean
+            Return Me.IsNull(Me.tableDTEvidencijaNova.SATIColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetSATINull()
+            Me(Me.tableDTEvidencijaNova.SATIColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property RADNIK() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTEvidencijaNova.RADNIKColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RADNIK' in table 'DTEvidencijaNova' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTEvidencijaNova.RADNIKColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsRADNIKNull() As Boolean
+            Return Me.IsNull(Me.tableDTEvidencijaNova.RADNIKColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetRADNIKNull()
+            Me(Me.tableDTEvidencijaNova.RADNIKColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property N11() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTEvidencijaNova.N11Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'N11' in table 'DTEvidencijaNova' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTEvidencijaNova.N11Column) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsN11Null() As Boolean
+            Return Me.IsNull(Me.tableDTEvidencijaNova.N11Column)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetN11Null()
+            Me(Me.tableDTEvidencijaNova.N11Column) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property N12() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTEvidencijaNova.N12Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'N12' in table 'DTEvidencijaNova' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTEvidencijaNova.N12Column) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsN12Null() As Boolean
+            Return Me.IsNull(Me.tableDTEvidencijaNova.N12Column)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetN12Null()
+            Me(Me.tableDTEvidencijaNova.N12Column) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property N13() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTEvidencijaNova.N13Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'N13' in table 'DTEvidencijaNova' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTEvidencijaNova.N13Column) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsN13Null() As Boolean
+            Return Me.IsNull(Me.tableDTEvidencijaNova.N13Column)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetN13Null()
+            Me(Me.tableDTEvidencijaNova.N13Column) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property N14() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTEvidencijaNova.N14Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'N14' in table 'DTEvidencijaNova' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTEvidencijaNova.N14Column) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsN14Null() As Boolean
+            Return Me.IsNull(Me.tableDTEvidencijaNova.N14Column)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetN14Null()
+            Me(Me.tableDTEvidencijaNova.N14Column) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property N15() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTEvidencijaNova.N15Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'N15' in table 'DTEvidencijaNova' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTEvidencijaNova.N15Column) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsN15Null() As Boolean
+            Return Me.IsNull(Me.tableDTEvidencijaNova.N15Column)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetN15Null()
+            Me(Me.tableDTEvidencijaNova.N15Column) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property N16() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTEvidencijaNova.N16Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'N16' in table 'DTEvidencijaNova' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTEvidencijaNova.N16Column) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsN16Null() As Boolean
+            Return Me.IsNull(Me.tableDTEvidencijaNova.N16Column)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetN16Null()
+            Me(Me.tableDTEvidencijaNova.N16Column) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property N17() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTEvidencijaNova.N17Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'N17' in table 'DTEvidencijaNova' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTEvidencijaNova.N17Column) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsN17Null() As Boolean
+            Return Me.IsNull(Me.tableDTEvidencijaNova.N17Column)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetN17Null()
+            Me(Me.tableDTEvidencijaNova.N17Column) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property N18() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTEvidencijaNova.N18Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'N18' in table 'DTEvidencijaNova' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTEvidencijaNova.N18Column) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsN18Null() As Boolean
+            Return Me.IsNull(Me.tableDTEvidencijaNova.N18Column)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetN18Null()
+            Me(Me.tableDTEvidencijaNova.N18Column) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+
+    Public Class DTEvidencijaNovaRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As DTEvidencijaNovaRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As DTEvidencijaNovaRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As DTEvidencijaNovaRow
             Get
                 Return Me.eventRow
             End Get

@@ -33,6 +33,8 @@ Partial Public Class RMIzvjestaji
 
     Private tablePolitikeDT As PolitikeDTDataTable
 
+    Private tableNarucenoIsporucenoDT As NarucenoIsporucenoDTDataTable
+
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Public Sub New()
         MyBase.New
@@ -61,6 +63,8 @@ Partial Public Class RMIzvjestaji
         MyBase.Tables.Add(Me.tableZahjtevZaOvjeravanjeDT)
         Me.tablePolitikeDT = New PolitikeDTDataTable()
         MyBase.Tables.Add(Me.tablePolitikeDT)
+        Me.tableNarucenoIsporucenoDT = New NarucenoIsporucenoDTDataTable()
+        MyBase.Tables.Add(Me.tableNarucenoIsporucenoDT)
     End Sub
 
     Public ReadOnly Property Faktura() As FakturaDataTable
@@ -132,6 +136,12 @@ Partial Public Class RMIzvjestaji
     Public ReadOnly Property PolitikeDT() As PolitikeDTDataTable
         Get
             Return Me.tablePolitikeDT
+        End Get
+    End Property
+
+    Public ReadOnly Property NarucenoIsporucenoDT() As NarucenoIsporucenoDTDataTable
+        Get
+            Return Me.tableNarucenoIsporucenoDT
         End Get
     End Property
 
@@ -10324,82 +10334,6 @@ Partial Public Class RMIzvjestaji
             Me.columnP_SAMORBR4 = MyBase.Columns("P_SAMORBR4")
             Me.columnP_SAMOKOL4 = MyBase.Columns("P_SAMOKOL4")
         End Sub
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Private Sub InitClass()
-            Me.columnC_NAZIVTARIFE = New Global.System.Data.DataColumn("C_NAZIVTARIFE", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnC_NAZIVTARIFE)
-            Me.columnC_TARIFA = New Global.System.Data.DataColumn("C_TARIFA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnC_TARIFA)
-            Me.columnC_NAIMENOVANJE = New Global.System.Data.DataColumn("C_NAIMENOVANJE", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnC_NAIMENOVANJE)
-            Me.columnR_EX = New Global.System.Data.DataColumn("R_EX", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnR_EX)
-            Me.columnD_JM = New Global.System.Data.DataColumn("D_JM", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnD_JM)
-            Me.columnD_ULAZ = New Global.System.Data.DataColumn("D_ULAZ", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnD_ULAZ)
-            Me.columnD_CIJENA = New Global.System.Data.DataColumn("D_CIJENA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnD_CIJENA)
-            Me.columnD_IZLAZ = New Global.System.Data.DataColumn("D_IZLAZ", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnD_IZLAZ)
-            Me.columnR_NAZIV = New Global.System.Data.DataColumn("R_NAZIV", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnR_NAZIV)
-            Me.columnD_VRIJEDNOST = New Global.System.Data.DataColumn("D_VRIJEDNOST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnD_VRIJEDNOST)
-            Me.columnK_RMZ_DOK = New Global.System.Data.DataColumn("K_RMZ_DOK", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnK_RMZ_DOK)
-            Me.columnK_RMZ_DATDOK = New Global.System.Data.DataColumn("K_RMZ_DATDOK", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnK_RMZ_DATDOK)
-            Me.columnK_RMZ_PRIMALAC = New Global.System.Data.DataColumn("K_RMZ_PRIMALAC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnK_RMZ_PRIMALAC)
-            Me.columnK_RMZ_DOKPRATECI = New Global.System.Data.DataColumn("K_RMZ_DOKPRATECI", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnK_RMZ_DOKPRATECI)
-            Me.columnK_RMZ_DATDOKPRATECI = New Global.System.Data.DataColumn("K_RMZ_DATDOKPRATECI", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnK_RMZ_DATDOKPRATECI)
-            Me.columnF_RMZ_PARTNER = New Global.System.Data.DataColumn("F_RMZ_PARTNER", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnF_RMZ_PARTNER)
-            Me.columnUG_BROJUGOVORA = New Global.System.Data.DataColumn("UG_BROJUGOVORA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnUG_BROJUGOVORA)
-            Me.columnUG_DATUMUGOVORA = New Global.System.Data.DataColumn("UG_DATUMUGOVORA", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnUG_DATUMUGOVORA)
-            Me.columnUG_NAPOMENA = New Global.System.Data.DataColumn("UG_NAPOMENA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnUG_NAPOMENA)
-            Me.columnUG_NASLOV = New Global.System.Data.DataColumn("UG_NASLOV", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnUG_NASLOV)
-            Me.columnUG_TOTALVRIJEDNOST = New Global.System.Data.DataColumn("UG_TOTALVRIJEDNOST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnUG_TOTALVRIJEDNOST)
-            Me.columnR_EXGRUPA = New Global.System.Data.DataColumn("R_EXGRUPA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnR_EXGRUPA)
-            Me.columnC_NAIMENOVANJEINT = New Global.System.Data.DataColumn("C_NAIMENOVANJEINT", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnC_NAIMENOVANJEINT)
-            Me.columnUG_ZAVRSETKA = New Global.System.Data.DataColumn("UG_ZAVRSETKA", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnUG_ZAVRSETKA)
-            Me.columnP_SAMOUCD = New Global.System.Data.DataColumn("P_SAMOUCD", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnP_SAMOUCD)
-            Me.columnP_SAMORBR = New Global.System.Data.DataColumn("P_SAMORBR", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnP_SAMORBR)
-            Me.columnP_SAMOKOL = New Global.System.Data.DataColumn("P_SAMOKOL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnP_SAMOKOL)
-            Me.columnP_SAMOUCD2 = New Global.System.Data.DataColumn("P_SAMOUCD2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnP_SAMOUCD2)
-            Me.columnP_SAMORBR2 = New Global.System.Data.DataColumn("P_SAMORBR2", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnP_SAMORBR2)
-            Me.columnP_SAMOKOL2 = New Global.System.Data.DataColumn("P_SAMOKOL2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnP_SAMOKOL2)
-            Me.columnP_SAMOUCD3 = New Global.System.Data.DataColumn("P_SAMOUCD3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnP_SAMOUCD3)
-            Me.columnP_SAMORBR3 = New Global.System.Data.DataColumn("P_SAMORBR3", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnP_SAMORBR3)
-            Me.columnP_SAMOKOL3 = New Global.System.Data.DataColumn("P_SAMOKOL3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnP_SAMOKOL3)
-            Me.columnP_SAMOUCD4 = New Global.System.Data.DataColumn("P_SAMOUCD4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnP_SAMOUCD4)
-            Me.columnP_SAMORBR4 = New Global.System.Data.DataColumn("P_SAMORBR4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnP_SAMORBR4)
-            Me.columnP_SAMOKOL4 = New Global.System.Data.DataColumn("P_SAMOKOL4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnP_SAMOKOL4)
-        End Sub
     End Class
 
     Public Delegate Sub RazduzniListRowChangeEventHandler(ByVal sender As Object, ByVal e As RazduzniListRowChangeEvent)
@@ -10746,10 +10680,10 @@ Partial Public Class RMIzvjestaji
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property P_SAMORBR4() As String
+        Public Property P_SAMORBR4() As Integer
             Get
                 Try 
-                    Return CType(Me(Me.tableRazduzniList.P_SAMORBR4Column),String)
+                    Return CType(Me(Me.tableRazduzniList.P_SAMORBR4Column),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'P_SAMORBR4' in table 'RazduzniList' is DBNull.", e)
                 End Try
@@ -10770,10 +10704,10 @@ Partial Public Class RMIzvjestaji
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property P_SAMOKOL4() As String
+        Public Property P_SAMOKOL4() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableRazduzniList.P_SAMOKOL4Column),String)
+                    Return CType(Me(Me.tableRazduzniList.P_SAMOKOL4Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'P_SAMOKOL4' in table 'RazduzniList' is DBNull.", e)
                 End Try
@@ -13982,5 +13916,594 @@ Partial Public Class RMIzvjestaji
         Public Sub SetPOPUSTOPISNull()
             Me(Me.tablePolitikeDT.POPUSTOPISColumn) = Global.System.Convert.DBNull
         End Sub
+    End Class
+
+    Partial Public Class NarucenoIsporucenoDTDataTable
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnGRUPA1 = MyBase.Columns("GRUPA1")
+            Me.columnGRUPA2 = MyBase.Columns("GRUPA2")
+            Me.columnGRUPA3 = MyBase.Columns("GRUPA3")
+            Me.columnGRUPA4 = MyBase.Columns("GRUPA4")
+            Me.columnDOK = MyBase.Columns("DOK")
+            Me.columnDATDOK = MyBase.Columns("DATDOK")
+            Me.columnVRSTADOK = MyBase.Columns("VRSTADOK")
+            Me.columnUG = MyBase.Columns("UG")
+            Me.columnNA = MyBase.Columns("NA")
+            Me.columnPO = MyBase.Columns("PO")
+            Me.columnIS = MyBase.Columns("IS")
+            Me.columnRA = MyBase.Columns("RA")
+            Me.columnSIFRA = MyBase.Columns("SIFRA")
+            Me.columnKATBR = MyBase.Columns("KATBR")
+            Me.columnJM = MyBase.Columns("JM")
+            Me.columnUG_KM = MyBase.Columns("UG_KM")
+            Me.columnNA_KM = MyBase.Columns("NA_KM")
+            Me.columnPO_KM = MyBase.Columns("PO_KM")
+            Me.columnIS_KM = MyBase.Columns("IS_KM")
+            Me.columnRA_KM = MyBase.Columns("RA_KM")
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnGRUPA1 = New Global.System.Data.DataColumn("GRUPA1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGRUPA1)
+            Me.columnGRUPA2 = New Global.System.Data.DataColumn("GRUPA2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGRUPA2)
+            Me.columnGRUPA3 = New Global.System.Data.DataColumn("GRUPA3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGRUPA3)
+            Me.columnGRUPA4 = New Global.System.Data.DataColumn("GRUPA4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGRUPA4)
+            Me.columnDOK = New Global.System.Data.DataColumn("DOK", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDOK)
+            Me.columnDATDOK = New Global.System.Data.DataColumn("DATDOK", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDATDOK)
+            Me.columnVRSTADOK = New Global.System.Data.DataColumn("VRSTADOK", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVRSTADOK)
+            Me.columnUG = New Global.System.Data.DataColumn("UG", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUG)
+            Me.columnNA = New Global.System.Data.DataColumn("NA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNA)
+            Me.columnPO = New Global.System.Data.DataColumn("PO", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPO)
+            Me.columnIS = New Global.System.Data.DataColumn("IS", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIS)
+            Me.columnRA = New Global.System.Data.DataColumn("RA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRA)
+            Me.columnSIFRA = New Global.System.Data.DataColumn("SIFRA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSIFRA)
+            Me.columnKATBR = New Global.System.Data.DataColumn("KATBR", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKATBR)
+            Me.columnJM = New Global.System.Data.DataColumn("JM", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnJM)
+            Me.columnUG_KM = New Global.System.Data.DataColumn("UG_KM", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUG_KM)
+            Me.columnNA_KM = New Global.System.Data.DataColumn("NA_KM", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNA_KM)
+            Me.columnPO_KM = New Global.System.Data.DataColumn("PO_KM", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPO_KM)
+            Me.columnIS_KM = New Global.System.Data.DataColumn("IS_KM", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIS_KM)
+            Me.columnRA_KM = New Global.System.Data.DataColumn("RA_KM", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRA_KM)
+        End Sub
+    End Class
+
+    Public Delegate Sub NarucenoIsporucenoDTRowChangeEventHandler(ByVal sender As Object, ByVal e As NarucenoIsporucenoDTRowChangeEvent)
+
+    Partial Public Class NarucenoIsporucenoDTRow
+        Inherits Global.System.Data.DataRow
+        Private tableNarucenoIsporucenoDT As NarucenoIsporucenoDTDataTable
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableNarucenoIsporucenoDT = CType(Me.Table,NarucenoIsporucenoDTDataTable)
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property GRUPA1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableNarucenoIsporucenoDT.GRUPA1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'GRUPA1' in table 'NarucenoIsporucenoDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNarucenoIsporucenoDT.GRUPA1Column) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsGRUPA1Null() As Boolean
+            Return Me.IsNull(Me.tableNarucenoIsporucenoDT.GRUPA1Column)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetGRUPA1Null()
+            Me(Me.tableNarucenoIsporucenoDT.GRUPA1Column) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property GRUPA2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableNarucenoIsporucenoDT.GRUPA2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'GRUPA2' in table 'NarucenoIsporucenoDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNarucenoIsporucenoDT.GRUPA2Column) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsGRUPA2Null() As Boolean
+            Return Me.IsNull(Me.tableNarucenoIsporucenoDT.GRUPA2Column)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetGRUPA2Null()
+            Me(Me.tableNarucenoIsporucenoDT.GRUPA2Column) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property GRUPA3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableNarucenoIsporucenoDT.GRUPA3Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'GRUPA3' in table 'NarucenoIsporucenoDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNarucenoIsporucenoDT.GRUPA3Column) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsGRUPA3Null() As Boolean
+            Return Me.IsNull(Me.tableNarucenoIsporucenoDT.GRUPA3Column)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetGRUPA3Null()
+            Me(Me.tableNarucenoIsporucenoDT.GRUPA3Column) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property GRUPA4() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableNarucenoIsporucenoDT.GRUPA4Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'GRUPA4' in table 'NarucenoIsporucenoDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNarucenoIsporucenoDT.GRUPA4Column) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsGRUPA4Null() As Boolean
+            Return Me.IsNull(Me.tableNarucenoIsporucenoDT.GRUPA4Column)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetGRUPA4Null()
+            Me(Me.tableNarucenoIsporucenoDT.GRUPA4Column) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property DOK() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableNarucenoIsporucenoDT.DOKColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DOK' in table 'NarucenoIsporucenoDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNarucenoIsporucenoDT.DOKColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsDOKNull() As Boolean
+            Return Me.IsNull(Me.tableNarucenoIsporucenoDT.DOKColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetDOKNull()
+            Me(Me.tableNarucenoIsporucenoDT.DOKColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property DATDOK() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableNarucenoIsporucenoDT.DATDOKColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DATDOK' in table 'NarucenoIsporucenoDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNarucenoIsporucenoDT.DATDOKColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsDATDOKNull() As Boolean
+            Return Me.IsNull(Me.tableNarucenoIsporucenoDT.DATDOKColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetDATDOKNull()
+            Me(Me.tableNarucenoIsporucenoDT.DATDOKColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property VRSTADOK() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableNarucenoIsporucenoDT.VRSTADOKColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'VRSTADOK' in table 'NarucenoIsporucenoDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNarucenoIsporucenoDT.VRSTADOKColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsVRSTADOKNull() As Boolean
+            Return Me.IsNull(Me.tableNarucenoIsporucenoDT.VRSTADOKColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetVRSTADOKNull()
+            Me(Me.tableNarucenoIsporucenoDT.VRSTADOKColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property UG() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableNarucenoIsporucenoDT.UGColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UG' in table 'NarucenoIsporucenoDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNarucenoIsporucenoDT.UGColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsUGNull() As Boolean
+            Return Me.IsNull(Me.tableNarucenoIsporucenoDT.UGColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetUGNull()
+            Me(Me.tableNarucenoIsporucenoDT.UGColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property NA() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableNarucenoIsporucenoDT.NAColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NA' in table 'NarucenoIsporucenoDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNarucenoIsporucenoDT.NAColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsNANull() As Boolean
+            Return Me.IsNull(Me.tableNarucenoIsporucenoDT.NAColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetNANull()
+            Me(Me.tableNarucenoIsporucenoDT.NAColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PO() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableNarucenoIsporucenoDT.POColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PO' in table 'NarucenoIsporucenoDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNarucenoIsporucenoDT.POColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPONull() As Boolean
+            Return Me.IsNull(Me.tableNarucenoIsporucenoDT.POColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPONull()
+            Me(Me.tableNarucenoIsporucenoDT.POColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property _IS() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableNarucenoIsporucenoDT.ISColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'IS' in table 'NarucenoIsporucenoDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNarucenoIsporucenoDT.ISColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsISNull() As Boolean
+            Return Me.IsNull(Me.tableNarucenoIsporucenoDT.ISColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetISNull()
+            Me(Me.tableNarucenoIsporucenoDT.ISColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property RA() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableNarucenoIsporucenoDT.RAColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RA' in table 'NarucenoIsporucenoDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNarucenoIsporucenoDT.RAColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsRANull() As Boolean
+            Return Me.IsNull(Me.tableNarucenoIsporucenoDT.RAColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetRANull()
+            Me(Me.tableNarucenoIsporucenoDT.RAColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property SIFRA() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableNarucenoIsporucenoDT.SIFRAColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SIFRA' in table 'NarucenoIsporucenoDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNarucenoIsporucenoDT.SIFRAColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsSIFRANull() As Boolean
+            Return Me.IsNull(Me.tableNarucenoIsporucenoDT.SIFRAColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetSIFRANull()
+            Me(Me.tableNarucenoIsporucenoDT.SIFRAColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property KATBR() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableNarucenoIsporucenoDT.KATBRColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'KATBR' in table 'NarucenoIsporucenoDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNarucenoIsporucenoDT.KATBRColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsKATBRNull() As Boolean
+            Return Me.IsNull(Me.tableNarucenoIsporucenoDT.KATBRColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetKATBRNull()
+            Me(Me.tableNarucenoIsporucenoDT.KATBRColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property JM() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableNarucenoIsporucenoDT.JMColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'JM' in table 'NarucenoIsporucenoDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNarucenoIsporucenoDT.JMColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsJMNull() As Boolean
+            Return Me.IsNull(Me.tableNarucenoIsporucenoDT.JMColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetJMNull()
+            Me(Me.tableNarucenoIsporucenoDT.JMColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property UG_KM() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableNarucenoIsporucenoDT.UG_KMColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UG_KM' in table 'NarucenoIsporucenoDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNarucenoIsporucenoDT.UG_KMColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsUG_KMNull() As Boolean
+            Return Me.IsNull(Me.tableNarucenoIsporucenoDT.UG_KMColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetUG_KMNull()
+            Me(Me.tableNarucenoIsporucenoDT.UG_KMColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property NA_KM() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableNarucenoIsporucenoDT.NA_KMColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NA_KM' in table 'NarucenoIsporucenoDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNarucenoIsporucenoDT.NA_KMColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsNA_KMNull() As Boolean
+            Return Me.IsNull(Me.tableNarucenoIsporucenoDT.NA_KMColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetNA_KMNull()
+            Me(Me.tableNarucenoIsporucenoDT.NA_KMColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PO_KM() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableNarucenoIsporucenoDT.PO_KMColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PO_KM' in table 'NarucenoIsporucenoDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNarucenoIsporucenoDT.PO_KMColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPO_KMNull() As Boolean
+            Return Me.IsNull(Me.tableNarucenoIsporucenoDT.PO_KMColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPO_KMNull()
+            Me(Me.tableNarucenoIsporucenoDT.PO_KMColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property IS_KM() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableNarucenoIsporucenoDT.IS_KMColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'IS_KM' in table 'NarucenoIsporucenoDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNarucenoIsporucenoDT.IS_KMColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsIS_KMNull() As Boolean
+            Return Me.IsNull(Me.tableNarucenoIsporucenoDT.IS_KMColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetIS_KMNull()
+            Me(Me.tableNarucenoIsporucenoDT.IS_KMColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property RA_KM() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableNarucenoIsporucenoDT.RA_KMColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RA_KM' in table 'NarucenoIsporucenoDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNarucenoIsporucenoDT.RA_KMColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsRA_KMNull() As Boolean
+            Return Me.IsNull(Me.tableNarucenoIsporucenoDT.RA_KMColumn)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetRA_KMNull()
+            Me(Me.tableNarucenoIsporucenoDT.RA_KMColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+
+    Public Class NarucenoIsporucenoDTRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As NarucenoIsporucenoDTRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As NarucenoIsporucenoDTRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As NarucenoIsporucenoDTRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
     End Class
 End Class
