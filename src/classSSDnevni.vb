@@ -2,7 +2,7 @@
 ''' Fixed-asset journal helpers: the structure of the local journal table cachoSSMaster (SSM_*)
 ''' that the fixed-asset forms fill from the exchange files and clone for their grids.
 ''' </summary>
-Public Class classSSDnevni
+Partial Public Class classSSDnevni
 
     ''' <summary>The local fixed-asset journal (tblSSMaster); cachoSSMaster_CreateStructure gives it its columns.</summary>
     Public Shared cachoSSMaster As New DataTable("tblSSMaster")
