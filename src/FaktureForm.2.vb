@@ -6,7 +6,7 @@ Imports DevExpress.XtraEditors.Repository
 Partial Public Class FaktureForm
 	Inherits DevExpress.XtraEditors.XtraForm
 
-	Private Sub FaktureForm_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+	Private Sub FaktureForm_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 		' Set before the tables are cleared, so code that tests isLoading treats the form as not
 		' ready while its data goes away.
 		isLoading = True
@@ -39,7 +39,7 @@ Partial Public Class FaktureForm
 
 	End Sub
 
-	Private Sub FaktureForm_HelpButtonClicked(sender As Object, e As System.ComponentModel.CancelEventArgs)
+	Private Sub FaktureForm_HelpButtonClicked(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.HelpButtonClicked
 		Select Case Me.vrstaDokumenta
 			Case VrsteDokumenata.VeleprodajneFakture
 				HelpPoziv(1201)
@@ -59,7 +59,7 @@ Partial Public Class FaktureForm
 		e.Cancel = True
 	End Sub
 
-	Private Sub FaktureForm_Load(sender As System.Object, e As System.EventArgs)
+	Private Sub FaktureForm_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 		isLoading = True
 		If gOnlineOffLine = OnlineOffLine.OffLine Then
 			Try

@@ -18,7 +18,7 @@ Partial Public Class GKImportIzvoda
     ''' F1 help for this form opens topic 11010304; cancelling the event stops the form's default
     ''' help handling.
     ''' </summary>
-    Private Sub GKImportIzvoda_HelpButtonClicked(sender As Object, e As CancelEventArgs)
+    Private Sub GKImportIzvoda_HelpButtonClicked(sender As Object, e As CancelEventArgs) Handles Me.HelpButtonClicked
         HelpPoziv(CStr(11010304))
         e.Cancel = True
     End Sub
@@ -26,7 +26,7 @@ Partial Public Class GKImportIzvoda
     ''' The setup below runs with isLoading set to True, and the flag is cleared only after the grid
     ''' highlighting is configured.
     ''' </summary>
-    Private Sub GKImportIzvoda_Load(sender As Object, e As EventArgs)
+    Private Sub GKImportIzvoda_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         isLoading = True
         RESURSI()
         PopulateComboOpcije()

@@ -418,7 +418,7 @@ Partial Public Class PartneriForm
     End Sub
 
 
-    Private Sub cmdDoc_Opening(sender As Object, e As System.ComponentModel.CancelEventArgs)
+    Private Sub cmdDoc_Opening(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles cmdDoc.Opening
         Dim View As DevExpress.XtraGrid.Views.Base.ColumnView = GCC.FocusedView
         Dim RowHnd = View.FocusedRowHandle
         Dim IDPartnerKase As Integer = NullToInt32(View.GetRowCellValue(RowHnd, colP_PLUKASE))

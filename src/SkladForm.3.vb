@@ -103,7 +103,7 @@ Partial Public Class SkladForm
             Me.cP.Dispose()
         End If
     End Sub
-    Private Sub txtPromoPartner_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub txtPromoPartner_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtPromoPartner.Validating
         Dim txt As DevExpress.XtraEditors.TextEdit = CType(sender, DevExpress.XtraEditors.TextEdit)
         If txt.Text = "" Then
             Me.lbnPromoPartner.Text = ""
@@ -170,7 +170,7 @@ Partial Public Class SkladForm
         ' which waits until binding completes.
         Me.Invoke(mDel, New Object() {dt})
     End Sub
-    Private Sub btnAkcijskiKuponi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnAkcijskiKuponi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAkcijskiKuponi.Click
         ' A value of 1 means online. The promotions form opens as a non-modal MDI child for this
         ' warehouse.
         If gOnlineOffLine = 1 Then

@@ -732,7 +732,7 @@ Partial Public Class TouchPOSForm
         presretniEnterKartice = False
     End Sub
 
-    Private Sub btnNazadKonobar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnNazadKonobar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNazadKonobar.Click
         If presretniEnterKartice = True Then
             Exit Sub
         End If

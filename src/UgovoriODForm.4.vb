@@ -64,7 +64,7 @@ Partial Public Class UgovoriODForm
         End If
     End Sub
 
-    Private Sub btnUgovoriTemplate_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnUgovoriTemplate_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnUgovoriTemplate.ItemClick
         ' Needs a focused row as well as a selection, since the single-selection path reads the
         ' focused row.
         If GView.RowCount = 0 Then Return

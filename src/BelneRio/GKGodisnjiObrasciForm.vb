@@ -29,7 +29,7 @@ Partial Public Class GKGodisnjiObrasciForm
     ''' Downloads the blank annual-statement workbook for the year chosen in cboGodina and lets the
     ''' user save it locally. Nothing happens when no year is chosen.
     ''' </summary>
-    Private Sub btnDownload_Click(sender As Object, e As EventArgs)
+    Private Sub btnDownload_Click(sender As Object, e As EventArgs) Handles btnDownload.Click
         If cboGodina.Text <> "" Then
             Dim fName As String = ""
             Dim cGod As Integer = CInt(cboGodina.EditValue)

@@ -246,7 +246,7 @@ Partial Public Class TouchPOSForm
         lblTotalRacun.Text = FormatNumber(ukupanIznos, 2)
     End Sub
 
-    Private Sub btnAdministracija_Click(sender As Object, e As EventArgs)
+    Private Sub btnAdministracija_Click(sender As Object, e As EventArgs) Handles btnAdministracija.Click
         If presretniEnterKartice Then Return
         Using TheForm As New TouchPOSAdminForm
             TheForm.myVS = myVS
