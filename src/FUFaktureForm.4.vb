@@ -348,4 +348,155 @@ Partial Public Class FUFaktureForm
     End Sub
 #End Region
 
+    Private Sub GVNacinPlacanja_InitNewRow(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs) Handles GVNacinPlacanja.InitNewRow
+        ' dodano jer je ostajao status prethodnog reda
+        Dim row As DataRow = GVNacinPlacanja.GetDataRow(e.RowHandle)
+        row("NP_RMZ_ID") = 0
+        row("RMZ_UPLATA") = [Decimal].Zero
+    End Sub
+
+    Private Sub GVSta_CustomDrawRowIndicator(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowIndicatorCustomDrawEventArgs) Handles GVSta.CustomDrawRowIndicator
+        If e.RowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
+            e.Handled = True
+            e.Painter.DrawObject(e.Info)
+            Dim rect As Rectangle = e.Bounds
+            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), rect)
+
+            rect.Height = rect.Height - 1
+            rect.Width = rect.Width - 1
+            e.Cache.DrawRectangle(Pens.Red, rect)
+
+        End If
+        If e.RowHandle >= 0 Then
+            ' Row numbers are 1-based: handle 0 shows "1".
+            e.Info.DisplayText = (e.RowHandle + 1).ToString
+        End If
+    End Sub
+
+    Private Sub GVZag_CustomDrawRowIndicator(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowIndicatorCustomDrawEventArgs) Handles GVZag.CustomDrawRowIndicator
+        If e.RowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
+            e.Handled = True
+            e.Painter.DrawObject(e.Info)
+            Dim r As Rectangle = e.Bounds
+
+            ' The indicator cell that has no row is painted normally first, then overlaid with red
+            ' at alpha 100 out of 255.
+            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), r)
+            ' DrawRectangle covers Width+1 by Height+1 pixels, so both sizes shrink by one to keep
+            ' the border inside the cell.
+            r.Height = r.Height - 1
+            r.Width = r.Width - 1
+            e.Cache.DrawRectangle(Pens.Red, r)
+        End If
+    End Sub
+
+    Private Sub btnDefaultIzgled_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnDefaultIzgled.ItemClick
+        DeleteUserSettings()
+    End Sub
+
+    Private Sub btnIzlaz_Click(sender As Object, e As EventArgs) Handles btnIzlaz.Click
+        Sviraj("IZLAZ")
+        Me.Close()
+    End Sub
+
+    Private Sub btnKnjizi_Click(sender As Object, e As EventArgs) Handles btnKnjizi.Click
+        Knjizi()
+    End Sub
+
+    Private Sub btnNovaStavka_Click(sender As Object, e As EventArgs) Handles btnNovaStavka.Click
+        NovaStavka(True)
+    End Sub
+
+    Private Sub btnOtkaziSta_Click(sender As Object, e As EventArgs) Handles btnOtkaziSta.Click
+        ' Cancel discards the line input and the line object, then returns to browse mode.
+        ClearStavke()
+        clSta.Dispose()
+        LockBasicWindow(0)
+        Sviraj("OTKAZ")
+    End Sub
+
+    Private Sub btnOtkaziZag_Click(sender As Object, e As EventArgs) Handles btnOtkaziZag.Click
+        ' The header object is discarded. NovoZaglavlje always creates a fresh classRMZag.
+        clZag.Dispose()
+        LockBasicWindow(0)
+        Sviraj("OTKAZ")
+    End Sub
+
+    Private Sub btnPopis_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPopis.ItemClick
+        Popis()
+    End Sub
+
+    Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
+        Printaj()
+    End Sub
+
+    Private Sub btnServisi_Click(sender As Object, e As EventArgs) Handles btnServisi.Click
+
+    End Sub
+
+    Private Sub btnSnimiIzgled_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSnimiIzgled.ItemClick
+        SaveUserSettings()
+    End Sub
+
+    Private Sub btnSnimiSta_Click(sender As Object, e As EventArgs) Handles btnSnimiSta.Click
+        ' The edit panel is unlocked only after a successful save, so a failed save keeps the
+        ' entered values open for correction.
+        If SnimiStavku() Then
+            Sviraj("STAVKA")
+            LockBasicWindow(0)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' A row with a stored document link offers only view and delete. A row without one offers only
+    ''' the two attach options, so a new document cannot overwrite an existing link.
+    ''' </summary>
+    Private Sub cm_Opening(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles cm.Opening
+        'da ne može upisati novi dokument na već postojeći
+        If NullToPrazno(GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colRMZ_DDC)) = "" Then
+            cm_new.Enabled = True
+            cm_view.Enabled = False
+            cm_NewTemp.Enabled = True
+            cm_Brisi.Enabled = False
+        Else
+            cm_new.Enabled = False
+            cm_view.Enabled = True
+            cm_NewTemp.Enabled = False
+            cm_Brisi.Enabled = True
+        End If
+    End Sub
+
+    Private Sub cm_brisi_Click(sender As Object, e As EventArgs) Handles cm_Brisi.Click
+        Dim SourceView As DevExpress.XtraGrid.Views.Base.ColumnView = GCZag.FocusedView
+        ' The stored link is expected as "archive path/name", split at the first "/". "A/B/c.pdf"
+        ' gives path "A" and name "B/c.pdf". A value without "/" makes Substring(0, -1) throw.
+        Dim docStr As String = SourceView.GetRowCellValue(SourceView.FocusedRowHandle, colRMZ_DDC)
+        If Not String.IsNullOrWhiteSpace(docStr) Then
+            Dim errStr As String
+            Dim ind As Int32 = docStr.IndexOf("/")
+            Dim docArhPath As String = docStr.Substring(0, ind)
+            Dim docName As String = docStr.Substring(ind + 1)
+
+            errStr = String.Empty
+            errStr = classDocumentManager.DeleteDocument(docArhPath, docName)
+
+            ' The row's link and icon are cleared only when DeleteDocument returns an empty or
+            ' whitespace message.
+            If String.IsNullOrWhiteSpace(errStr) Then
+                SourceView.SetRowCellValue(SourceView.FocusedRowHandle, colRMZ_DDC, String.Empty)
+                SourceView.SetRowCellValue(SourceView.FocusedRowHandle, col_DOCFLAG, 0)
+            Else
+            End If
+        Else
+        End If
+    End Sub
+
+    Private Sub cm_view_Click(sender As Object, e As EventArgs) Handles cm_view.Click
+        Dim SourceView As DevExpress.XtraGrid.Views.Base.ColumnView = GCZag.FocusedView
+        Dim docStr As String = SourceView.GetRowCellValue(SourceView.FocusedRowHandle, colRMZ_DDC)
+        If Not String.IsNullOrWhiteSpace(docStr) Then
+            classDocumentManager.Open(docStr)
+        End If
+
+    End Sub
 End Class

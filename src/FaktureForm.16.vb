@@ -669,4 +669,306 @@ Partial Public Class FaktureForm
     Private Sub cm_KontrolaRaspolozivosti_Click(sender As Object, e As EventArgs) Handles cm_KontrolaRaspolozivosti.Click
         KontrolaRaspolozivostiArtikla()
     End Sub
+
+    Private Sub GVSta_CustomDrawCell(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.RowCellCustomDrawEventArgs) Handles GVSta.CustomDrawCell
+        If e.Column.FieldName = "RMS_SIFRA" Then
+            If e.RowHandle >= 0 Then
+                Dim myID As Integer
+                myID = GVSta.GetRowCellDisplayText(e.RowHandle, colRMS_ID)
+                ' A negative RMS_ID shows the item code in red.
+                If myID < 0 Then
+                    e.Appearance.ForeColor = Color.Red
+                End If
+            End If
+        End If
+        '-  se bojaju redovi za Rokove
+        If e.Column.FieldName = "RMS_ROK" Then
+            ' Expiry colouring applies only when FEFO tracking mode is 3. An 11-character code is
+            ' checked against its expiry date. A 5-character code is marked red whenever the
+            ' article has a shelf life in days.
+            If GetFirma.PracenjeFEFO = 3 Then
+                If e.RowHandle >= 0 Then
+                    Dim sifra As String
+                    Dim datDok As String
+                    Dim datDok2 As String
+                    Dim rok As Date
+                    sifra = GVSta.GetRowCellDisplayText(e.RowHandle, colRMS_SIFRA)
+                    ' The document date comes from the focused header, because the shown items
+                    ' belong to that header.
+                    datDok = GVZag.GetFocusedRowCellValue(colRMZ_DATDOK)
+                    datDok2 = datDok
+                    If sifra.Length = 11 Then
+                        Try
+                            ' If the expiry text is not a date, the cell stays uncoloured and no
+                            ' status check is made.
+                            rok = CDate(GVSta.GetRowCellDisplayText(e.RowHandle, colRMS_ROK))
+                        Catch
+                            e.Appearance.BackColor = Color.Transparent
+                            Exit Sub
+                        End Try
+                        ' Status 0 leaves the cell plain, 1 marks it orange, and any other status
+                        ' marks it red.
+                        Select Case clsFEFO3.StatusStavke(sifra, CDate(datDok), CDate(datDok2), rok, 5)
+                            Case 0
+                                e.Appearance.BackColor = Color.Transparent
+                            Case 1
+                                e.Appearance.BackColor = Color.Orange
+                            Case Else
+                                e.Appearance.BackColor = Color.Red
+                        End Select
+                    ElseIf sifra.Length = 5 Then
+                        Dim myArtikl As New classArtikal(sifra)
+                        If Convert.ToBoolean(NullToNula(myArtikl.DaniTrajanja > 0)) Then e.Appearance.BackColor = Color.Red
+                    End If
+                End If
+            End If
+        End If
+    End Sub
+
+    Private Sub GVSta_CustomDrawRowIndicator(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowIndicatorCustomDrawEventArgs) Handles GVSta.CustomDrawRowIndicator
+        If e.RowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
+            e.Handled = True
+            e.Painter.DrawObject(e.Info)
+            Dim rect As Rectangle = e.Bounds
+            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), rect)
+
+            rect.Height = rect.Height - 1
+            rect.Width = rect.Width - 1
+            e.Cache.DrawRectangle(Pens.Red, rect)
+
+        End If
+        If e.RowHandle >= 0 Then
+            ' Row numbers are 1-based: handle 0 shows "1".
+            e.Info.DisplayText = (e.RowHandle + 1).ToString
+        End If
+    End Sub
+
+    Private Sub GVSta2_CustomDrawCell(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowCellCustomDrawEventArgs) Handles GVSta2.CustomDrawCell
+        If e.Column.FieldName = "RMS_SIFRA" AndAlso e.RowHandle >= 0 Then
+            'Ako je ID<0 onda OBRISAN 
+            If CInt(GVSta2.GetRowCellDisplayText(e.RowHandle, colRMS_ID2)) < 0 Then
+                e.Appearance.ForeColor = Color.Red
+            End If
+        End If
+    End Sub
+
+    Private Sub GVZag_CustomDrawCell(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowCellCustomDrawEventArgs) Handles GVZag.CustomDrawCell
+        If e.Column.FieldName = "RMZ_DOK" AndAlso e.RowHandle >= 0 Then
+            'Ako je ID<0 onda OBRISAN 
+            If CInt(GVZag.GetRowCellDisplayText(e.RowHandle, colRMZ_ID)) < 0 Then
+                e.Appearance.ForeColor = Color.Red
+            End If
+        End If
+    End Sub
+
+    Private Sub GVZag_CustomDrawRowIndicator(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowIndicatorCustomDrawEventArgs) Handles GVZag.CustomDrawRowIndicator
+        If e.RowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
+            e.Handled = True
+            e.Painter.DrawObject(e.Info)
+            Dim r As Rectangle = e.Bounds
+
+            ' The indicator cell that has no row is painted normally first, then overlaid with red
+            ' at alpha 100 out of 255.
+            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), r)
+            ' DrawRectangle covers Width+1 by Height+1 pixels, so both sizes shrink by one to keep
+            ' the border inside the cell.
+            r.Height = r.Height - 1
+            r.Width = r.Width - 1
+            e.Cache.DrawRectangle(Pens.Red, r)
+        End If
+    End Sub
+
+    Private Sub GVZag_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GVZag.FocusedRowChanged
+
+        If isLoading = True Then Exit Sub
+
+        ' Negative handles are group or special rows and have no header ID.
+        If GVZag.FocusedRowHandle >= 0 Then
+
+            PostaviPravo(GVZag.GetRowCellValue(e.FocusedRowHandle, colRMZ_SKLADISTE))
+
+            Dim ST_Id As Integer
+
+            ST_Id = GVZag.GetRowCellValue(e.FocusedRowHandle, colRMZ_ID)
+
+            PopulateGridStavke(ST_Id)
+
+            ' The contract items load only in online mode and only for a nonzero contract ID.
+            ' NullToNula turns a null into 0.
+            If gOnlineOffLine = 1 Then
+                Dim bjoir As Decimal = NullToNula(GVZag.GetRowCellValue(e.FocusedRowHandle, Me.colRMZ_REAL_UGOVORID))
+
+                If bjoir <> 0 Then
+
+                    NapuniUgovorneStavke(GVZag.GetRowCellValue(e.FocusedRowHandle, Me.colRMZ_REAL_UGOVORID))
+
+                End If
+
+            End If
+
+        Else
+
+            GCSta.DataSource = Nothing
+
+        End If
+
+    End Sub
+
+    Private Sub TLV_CustomDrawNodeCell(sender As Object, e As DevExpress.XtraTreeList.CustomDrawNodeCellEventArgs) Handles TLV.CustomDrawNodeCell
+        If e.Node Is TLV.FocusedNode Then
+            e.Cache.FillRectangle(SystemBrushes.Highlight, e.Bounds)
+            ' The focused node is always drawn in system highlight colours. Handled = True skips
+            ' the default drawing.
+            e.Cache.DrawString(e.CellText, e.Appearance.Font, SystemBrushes.HighlightText, e.Bounds, e.Appearance.GetStringFormat())
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub TLV_GetSelectImage(sender As Object, e As DevExpress.XtraTreeList.GetSelectImageEventArgs) Handles TLV.GetSelectImage
+        ' Root node uses image 0. A focused child uses image 2 and other children use image 1.
+        If e.Node.ParentNode Is Nothing Then
+            e.NodeImageIndex = 0
+        Else
+            If e.FocusedNode = True Then
+                e.NodeImageIndex = 2
+            Else
+                e.NodeImageIndex = 1
+            End If
+        End If
+    End Sub
+
+    Private Sub btnIzlaz_Click(sender As Object, e As EventArgs) Handles btnIzlaz.Click
+        Sviraj("IZLAZ")
+        Me.Close()
+    End Sub
+
+    Private Sub btnServisi_Click(sender As Object, e As EventArgs) Handles btnServisi.Click
+
+    End Sub
+
+    Private Sub cboGodina_EditValueChanged(sender As Object, e As EventArgs) Handles cboGodina.EditValueChanged
+        ' isLoading blocks re-entry while the grids reload, since reloading can raise this event
+        ' again.
+        If Not isLoading Then
+            isLoading = True
+            ' "Dnevnik" is journal mode (myPRIKAZ 0, default background); any other value is a
+            ' year or year range and gets the LemonChiffon background so the two modes look
+            ' different.
+            If cboGodina.EditValue = "Dnevnik" Then
+                TLV.Appearance.Empty.BackColor = _DefBGColor
+                TLV.Appearance.Row.BackColor = _DefBGColor
+                myPRIKAZ = 0
+            Else
+                TLV.Appearance.Empty.BackColor = Color.LemonChiffon
+                TLV.Appearance.Row.BackColor = Color.LemonChiffon
+                myPRIKAZ = 1
+            End If
+            PopulateGridZaglavlja()
+            ' Lines are loaded only for the focused header. With no headers, both line grids are
+            ' emptied so they don't keep lines from the previous selection.
+            If GVZag.RowCount > 0 Then
+                PopulateGridStavke(GVZag.GetFocusedRowCellValue(colRMZ_ID))
+            Else
+                GCSta.DataSource = Nothing
+                GCSta2.DataSource = Nothing
+                ButtonsEnabled("CboGodineMaksuzija")
+            End If
+            isLoading = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' A row with a stored document link offers only view and delete. A row without one offers only
+    ''' the two attach options, so a new document cannot overwrite an existing link.
+    ''' </summary>
+    Private Sub cm_Opening(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles cm.Opening
+        'da ne može upisati novi dokument na već postojeći
+        If NullToPrazno(GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colRMZ_DDC)) = "" Then
+            cm_new.Enabled = True
+            cm_view.Enabled = False
+            cm_NewTemp.Enabled = True
+            cm_Brisi.Enabled = False
+        Else
+            cm_new.Enabled = False
+            cm_view.Enabled = True
+            cm_NewTemp.Enabled = False
+            cm_Brisi.Enabled = True
+        End If
+    End Sub
+
+    Private Sub cm_brisi_Click(sender As Object, e As EventArgs) Handles cm_Brisi.Click
+        Dim SourceView As DevExpress.XtraGrid.Views.Base.ColumnView = GCZag.FocusedView
+        ' The stored link is expected as "archive path/name", split at the first "/". "A/B/c.pdf"
+        ' gives path "A" and name "B/c.pdf". A value without "/" makes Substring(0, -1) throw.
+        Dim docStr As String = SourceView.GetRowCellValue(SourceView.FocusedRowHandle, colRMZ_DDC)
+        If Not String.IsNullOrWhiteSpace(docStr) Then
+            Dim errStr As String
+            Dim ind As Int32 = docStr.IndexOf("/")
+            Dim docArhPath As String = docStr.Substring(0, ind)
+            Dim docName As String = docStr.Substring(ind + 1)
+
+            errStr = String.Empty
+            errStr = classDocumentManager.DeleteDocument(docArhPath, docName)
+
+            ' The row's link and icon are cleared only when DeleteDocument returns an empty or
+            ' whitespace message.
+            If String.IsNullOrWhiteSpace(errStr) Then
+                SourceView.SetRowCellValue(SourceView.FocusedRowHandle, colRMZ_DDC, String.Empty)
+                SourceView.SetRowCellValue(SourceView.FocusedRowHandle, col_DOCFLAG, 0)
+            Else
+            End If
+        Else
+        End If
+    End Sub
+
+    Private Sub cm_new_Click(sender As Object, e As EventArgs) Handles cm_new.Click
+        Dim currView As DevExpress.XtraGrid.Views.Base.ColumnView = GCZag.FocusedView
+        Dim ID As Integer = CInt(currView.GetRowCellValue(currView.FocusedRowHandle, colRMZ_ID))
+        Dim tempFileName As String = String.Empty
+        Dim naslov As String = String.Empty
+
+        ' ID 0 means there is no usable header row, so nothing is browsed.
+        If ID <> 0 Then
+            naslov = LR(80, -1) & ": " & currView.GetRowCellValue(currView.FocusedRowHandle, colRMZ_DOK) & " (" & currView.GetRowCellValue(currView.FocusedRowHandle, colRMZ_DATDOK) & ")"
+
+            tempFileName = classDocumentManager.Browse(2, ID, naslov)
+            ' Browse signals failure with an "ERROR:" prefix. A result may list several files
+            ' separated by "|", and only the first is stored.
+            If Not String.IsNullOrWhiteSpace(tempFileName) AndAlso tempFileName.StartsWith("ERROR:") = False Then
+                Dim Docs() As String
+                Docs = tempFileName.Split("|")
+
+                ' The extension-to-DOCFLAG mapping is repeated in UploadIztempCallback, so both
+                ' must change together.
+                Select Case System.IO.Path.GetExtension(Docs(0).ToString)
+                    Case ".doc", ".docx"
+                        currView.SetFocusedRowCellValue(col_DOCFLAG, 6)
+                    Case ".xls", ".xlsx"
+                        currView.SetFocusedRowCellValue(col_DOCFLAG, 2)
+                    Case ".pdf"
+                        currView.SetFocusedRowCellValue(col_DOCFLAG, 4)
+                    Case ".jpg", ".png"
+                        currView.SetFocusedRowCellValue(col_DOCFLAG, 3)
+                    Case ".zip", ".rar"
+                        currView.SetFocusedRowCellValue(col_DOCFLAG, 7)
+                    Case Else
+                        currView.SetFocusedRowCellValue(col_DOCFLAG, 5)
+                End Select
+
+                currView.SetFocusedRowCellValue(colRMZ_DDC, Docs(0).ToString)
+
+            End If
+
+        End If
+
+    End Sub
+
+    Private Sub cm_view_Click(sender As Object, e As EventArgs) Handles cm_view.Click
+        Dim SourceView As DevExpress.XtraGrid.Views.Base.ColumnView = GCZag.FocusedView
+        Dim docStr As String = SourceView.GetRowCellValue(SourceView.FocusedRowHandle, colRMZ_DDC)
+        If Not String.IsNullOrWhiteSpace(docStr) Then
+            classDocumentManager.Open(docStr)
+        End If
+
+    End Sub
 End Class

@@ -643,4 +643,106 @@ Partial Public Class FaktureSchedule
     End Sub
 #End Region
 
+    Private Sub GVSta_CustomDrawCell(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.RowCellCustomDrawEventArgs) Handles GVSta.CustomDrawCell
+        If e.Column.FieldName = "RMS_SIFRA" Then
+            If e.RowHandle >= 0 Then
+                If CInt(GVSta.GetRowCellDisplayText(e.RowHandle, colRMS_ID)) < 0 Then
+                    e.Appearance.ForeColor = Color.Red
+                End If
+            End If
+        End If
+    End Sub
+
+    Private Sub GVSta_CustomDrawRowIndicator(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowIndicatorCustomDrawEventArgs) Handles GVSta.CustomDrawRowIndicator
+        If e.RowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
+            e.Handled = True
+            e.Painter.DrawObject(e.Info)
+            Dim rect As Rectangle = e.Bounds
+            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), rect)
+
+            rect.Height = rect.Height - 1
+            rect.Width = rect.Width - 1
+            e.Cache.DrawRectangle(Pens.Red, rect)
+
+        End If
+        If e.RowHandle >= 0 Then
+            ' Row numbers are 1-based: handle 0 shows "1".
+            e.Info.DisplayText = (e.RowHandle + 1).ToString
+        End If
+    End Sub
+
+    Private Sub GVSta2_CustomDrawCell(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowCellCustomDrawEventArgs) Handles GVSta2.CustomDrawCell
+        If e.Column.FieldName = "RMS_SIFRA" AndAlso e.RowHandle >= 0 Then
+            'Ako je ID<0 onda OBRISAN 
+            If CInt(GVSta2.GetRowCellDisplayText(e.RowHandle, colRMS_ID2)) < 0 Then
+                e.Appearance.ForeColor = Color.Red
+            End If
+        End If
+    End Sub
+
+    Private Sub GVZag_CustomDrawCell(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowCellCustomDrawEventArgs) Handles GVZag.CustomDrawCell
+        If e.Column.FieldName = "RMZ_DOK" AndAlso e.RowHandle >= 0 Then
+            'Ako je ID<0 onda OBRISAN 
+            If CInt(GVZag.GetRowCellDisplayText(e.RowHandle, colRMZ_ID)) < 0 Then
+                e.Appearance.ForeColor = Color.Red
+            End If
+        End If
+    End Sub
+
+    Private Sub GVZag_CustomDrawRowIndicator(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowIndicatorCustomDrawEventArgs) Handles GVZag.CustomDrawRowIndicator
+        If e.RowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
+            e.Handled = True
+            e.Painter.DrawObject(e.Info)
+            Dim r As Rectangle = e.Bounds
+
+            ' The indicator cell that has no row is painted normally first, then overlaid with red
+            ' at alpha 100 out of 255.
+            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), r)
+            ' DrawRectangle covers Width+1 by Height+1 pixels, so both sizes shrink by one to keep
+            ' the border inside the cell.
+            r.Height = r.Height - 1
+            r.Width = r.Width - 1
+            e.Cache.DrawRectangle(Pens.Red, r)
+        End If
+    End Sub
+
+    Private Sub GVZag_FocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GVZag.FocusedRowChanged
+        If isLoading = True Then
+            Exit Sub
+        End If
+        If GVZag.FocusedRowHandle >= 0 Then
+            PostaviPravo(GVZag.GetRowCellValue(e.FocusedRowHandle, colRMZ_SKLADISTE))
+            PopulateGridStavke(CInt(GVZag.GetRowCellValue(e.FocusedRowHandle, colRMZ_ID)))
+        Else
+            GCSta.DataSource = Nothing
+        End If
+    End Sub
+
+    Private Sub TLV_CustomDrawNodeCell(sender As Object, e As DevExpress.XtraTreeList.CustomDrawNodeCellEventArgs) Handles TLV.CustomDrawNodeCell
+        If e.Node Is TLV.FocusedNode Then
+            e.Cache.FillRectangle(SystemBrushes.Highlight, e.Bounds)
+            ' The focused node is always drawn in system highlight colours. Handled = True skips
+            ' the default drawing.
+            e.Cache.DrawString(e.CellText, e.Appearance.Font, SystemBrushes.HighlightText, e.Bounds, e.Appearance.GetStringFormat())
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub TLV_GetSelectImage(sender As Object, e As DevExpress.XtraTreeList.GetSelectImageEventArgs) Handles TLV.GetSelectImage
+        ' Root node uses image 0. A focused child uses image 2 and other children use image 1.
+        If e.Node.ParentNode Is Nothing Then
+            e.NodeImageIndex = 0
+        Else
+            If e.FocusedNode = True Then
+                e.NodeImageIndex = 2
+            Else
+                e.NodeImageIndex = 1
+            End If
+        End If
+    End Sub
+
+    Private Sub btnIzlaz_Click(sender As Object, e As EventArgs) Handles btnIzlaz.Click
+        Sviraj("IZLAZ")
+        Me.Close()
+    End Sub
 End Class
