@@ -385,4 +385,217 @@ Partial Public Class NarudzbeDobavForm
         ProgresStanjaCjen.Visible = False
         SetHourGlass(False)
     End Sub
+
+    Private Sub ceKolicina_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ceKolicina.Validating
+
+        Dim ceKol As DevExpress.XtraEditors.CalcEdit
+
+        ceKol = CType(sender, DevExpress.XtraEditors.CalcEdit)
+        ' A zero quantity skips recalculation, but the package flag and label below are still
+        ' reset.
+        If ceKol.EditValue <> 0 Then
+            If chkKolicina.Checked Then
+                ' When checked, the entered number counts packages and is converted to units for
+                ' this item.
+                ceKol.EditValue = classArtikal.VratiKolicinuPoPaketima(txtSifra.Text, ceKol.EditValue)
+            End If
+            PreracunStavki()
+        End If
+        ' The package mode applies to one entry only, so the next quantity is read as units again.
+        chkKolicina.Checked = False
+        lblKolicina.Text = LR(929, -1)
+    End Sub
+
+    Private Sub chkKolicina_CheckedChanged(sender As Object, e As EventArgs) Handles chkKolicina.CheckedChanged
+        If chkKolicina.Checked() Then
+            lblKolicina.Text = LR(2038)
+        Else
+            lblKolicina.Text = LR(929)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' A row with a stored document link offers only view and delete. A row without one offers only
+    ''' the two attach options, so a new document cannot overwrite an existing link.
+    ''' </summary>
+    Private Sub cm_Opening(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles cm.Opening
+        'da ne može upisati novi dokument na već postojeći
+        If NullToPrazno(GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colRMZ_DDC)) = "" Then
+            cm_new.Enabled = True
+            cm_view.Enabled = False
+            cm_NewTemp.Enabled = True
+            cm_Brisi.Enabled = False
+        Else
+            cm_new.Enabled = False
+            cm_view.Enabled = True
+            cm_NewTemp.Enabled = False
+            cm_Brisi.Enabled = True
+        End If
+    End Sub
+
+    Private Sub cm_brisi_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cm_Brisi.Click
+        Dim myView As DevExpress.XtraGrid.Views.Base.ColumnView = CType(GCZag.FocusedView, DevExpress.XtraGrid.Views.Base.ColumnView)
+        Dim doc = CStr(myView.GetRowCellValue(myView.FocusedRowHandle, colRMZ_DDC))
+
+        If Not String.IsNullOrWhiteSpace(doc) Then
+            Dim docnum As String
+            Dim vrsta As String
+
+            ' The stored link must contain "/". The text before the first slash is the kind and
+            ' the rest is the number, so "A/B" gives kind "A" and number "B".
+            Dim index As Integer = doc.IndexOf("/")
+
+            vrsta = doc.Substring(0, index)
+            docnum = doc.Substring(index + 1)
+            doc = String.Empty
+            doc = classDocumentManager.DeleteDocument(vrsta, docnum)
+            ' An empty result from DeleteDocument means success. Only then is the link cleared,
+            ' otherwise the row keeps it.
+            If String.IsNullOrWhiteSpace(doc) Then
+                myView.SetRowCellValue(myView.FocusedRowHandle, colRMZ_DDC, String.Empty)
+                myView.SetRowCellValue(myView.FocusedRowHandle, colDOCFLAG, 0)
+            End If
+        Else
+            Exit Sub
+        End If
+    End Sub
+
+    Private Sub cm_new_Click(sender As Object, e As EventArgs) Handles cm_new.Click
+
+        Dim myView As DevExpress.XtraGrid.Views.Base.ColumnView
+        myView = CType(GCZag.FocusedView, DevExpress.XtraGrid.Views.Base.ColumnView)
+
+        Dim MatID As Integer = CInt(myView.GetRowCellValue(myView.FocusedRowHandle, colRMZ_ID))
+        Dim DocID As String = String.Empty
+        Dim Opis As String = String.Empty
+
+        'da ne ide na dupli enter  
+        If MatID = 0 Then
+            Exit Sub
+        End If
+
+        Opis = LR(81) & ": " & myView.GetRowCellValue(myView.FocusedRowHandle, colRMZ_DOK) & " (" & myView.GetRowCellValue(myView.FocusedRowHandle, colRMZ_DATDOK) & ")"
+        Select Case _vrstaDokumenta
+
+            Case VrsteDokumenata.VeleprodajnePrijenosnice
+            Case VrsteDokumenata.MaloprodajnePrijenosnice
+            Case VrsteDokumenata.ProizvodnePrijenosnice
+        End Select
+
+        DocID = classDocumentManager.Browse(2, MatID, Opis) 'šalje djelomicni opis a sifra dokumenta je sifra materijala
+        If String.IsNullOrWhiteSpace(DocID) Then                                                             'no document selected
+            Exit Sub
+        End If
+
+        ' A result starting with "ERROR:" is a failure message, not a document reference.
+        If DocID.StartsWith("ERROR:") Then
+            Exit Sub
+        End If
+
+        Dim clemses As String()
+        ' Browse returns several "|"-separated parts. Only the first is stored, and its extension
+        ' picks the icon flag.
+        clemses = DocID.Split("|")
+        Dim doctype As String = System.IO.Path.GetExtension(clemses(0).ToString)
+        ' Flag codes are 6 Word, 2 Excel, 4 PDF, 3 image, 7 archive, 5 other, and 0 none (set on
+        ' delete). UploadIztempCallback uses the same mapping, so change both together.
+        Select Case doctype
+
+
+            Case ".doc", ".docx"
+                myView.SetFocusedRowCellValue(colDOCFLAG, 6)
+            Case ".xls", ".xlsx"
+                myView.SetFocusedRowCellValue(colDOCFLAG, 2)
+            Case ".pdf"
+                myView.SetFocusedRowCellValue(colDOCFLAG, 4)
+            Case ".jpg", ".png"
+                myView.SetFocusedRowCellValue(colDOCFLAG, 3)
+            Case ".zip", ".rar"
+                myView.SetFocusedRowCellValue(colDOCFLAG, 7)
+            Case Else
+                myView.SetFocusedRowCellValue(colDOCFLAG, 5) 'other
+        End Select
+        myView.SetFocusedRowCellValue(colRMZ_DDC, clemses(0).ToString)
+
+    End Sub
+
+    Private Sub cm_view_Click(sender As Object, e As EventArgs) Handles cm_view.Click
+        Dim SourceView As DevExpress.XtraGrid.Views.Base.ColumnView = GCZag.FocusedView
+        Dim docStr As String = SourceView.GetRowCellValue(SourceView.FocusedRowHandle, colRMZ_DDC)
+        If Not String.IsNullOrWhiteSpace(docStr) Then
+            classDocumentManager.Open(docStr)
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' The label shows LR(1118) when the code starts with "-" (name search) and LR(181) otherwise.
+    ''' It is only re-evaluated at length 1 and at length 0.
+    ''' </summary>
+    Private Sub txtSifra_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txtSifra.EditValueChanged
+        If txtSifra.Text.Length = 1 Then
+            Select Case txtSifra.Text.Substring(0, 1)
+                Case "-"
+                    lblSifra.Text = LR(1118)
+                Case Else
+                    lblSifra.Text = LR(181)
+            End Select
+        ElseIf txtSifra.Text.Length = 0 Then
+            lblSifra.Text = LR(181)
+            lbnSifra.Text = String.Empty
+        End If
+    End Sub
+
+    Private Sub txtSifra_GotFocus(sender As Object, e As EventArgs) Handles txtSifra.GotFocus
+        ' Remembers the code held when focus arrived.
+        myOldSifra = NullToPrazno(CType(sender, DevExpress.XtraEditors.TextEdit).EditValue)
+        sender.SelectAll()
+    End Sub
+
+    Private Sub TEXTKontrole_GotFocus(sender As Object, e As EventArgs) _
+        Handles ceCijenaKM.GotFocus, ceCijenaValuta.GotFocus, ceIznosKM.GotFocus, ceIznosValuta.GotFocus, cePotvrdjeno.GotFocus,
+            txtNapomena.GotFocus
+        ' Selecting all on focus means typing replaces the old value.
+        sender.SelectAll()
+    End Sub
+
+    Private Sub ceStavke_Validated(sender As Object, e As EventArgs) _
+        Handles ceCijenaValuta.Validated, cePotvrdjeno.Validated
+        ' The KM price and both amounts follow the currency price and the confirmed quantity.
+        PreracunStavki()
+    End Sub
+
+    Private Sub txtDobavljac_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles txtDobavljac.Validating
+        Dim txt As DevExpress.XtraEditors.TextEdit = CType(sender, DevExpress.XtraEditors.TextEdit)
+        If txt.Text = "" Then
+            Me.lbnDobavljac.Text = ""
+        Else
+            Me.cPartner = New classPartneri(txt.Text)
+            ' An empty Naziv means the code matched no partner, so the partner search opens prefilled
+            ' with the typed text.
+            If Me.cPartner.Naziv <> "" Then
+                Me.lbnDobavljac.Text = Me.cPartner.Naziv
+            Else
+                Dim fPar As New PartneriForm(1)
+                ' A leading "-" makes the search run by name instead of by code.
+                If txt.Text.StartsWith("-") Then
+                    fPar.VrstaPoziva = VrstaPozivaEnum.Naziv
+                End If
+                fPar.SetPartnerCallBack = New SetPartnerDelegat(AddressOf DobavljacCallback)
+                fPar.PosiljalacVrijednost = txt.Text
+                If fPar.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then
+                    txt.Text = ""
+                    Me.lbnDobavljac.Text = ""
+                    e.Cancel = True
+                End If
+                fPar.Close()
+            End If
+            Me.cPartner.Dispose()
+        End If
+    End Sub
+
+    Private Sub DobavljacCallback(ByVal sifra As String, ByVal Naziv As String)
+        txtDobavljac.Text = sifra
+        lbnDobavljac.Text = Naziv
+    End Sub
 End Class

@@ -473,4 +473,85 @@ Partial Public Class RMNarudzbeKupacaForm
         ButtonsEnabled()
     End Sub
 
+    Private Sub cboGodina_EditValueChanged(sender As Object, e As EventArgs) Handles cboGodina.EditValueChanged
+        If isLoading = True Then Exit Sub
+        ' Blocks re-entry while the header grid is rebuilt.
+        isLoading = True
+        ' The journal view uses default colours and myPRIKAZ 0. Any year is tinted and uses 1.
+        If cboGodina.EditValue = "Dnevnik" Then
+            TLV.Appearance.Empty.BackColor = _DefBGColor
+            TLV.Appearance.Row.BackColor = _DefBGColor
+            myPRIKAZ = 0
+        Else
+            TLV.Appearance.Empty.BackColor = System.Drawing.Color.LemonChiffon
+            TLV.Appearance.Row.BackColor = System.Drawing.Color.LemonChiffon
+            myPRIKAZ = 1
+        End If
+        PopulateGridZaglavljaSinhrono()
+        If GVZag.RowCount > 0 Then
+            PopulateGridStavke(GVZag.GetFocusedRowCellValue(colRMZ_ID), GVZag.GetFocusedRowCellValue(colRMZ_OTAC_ID))
+        Else
+            GCSta.DataSource = Nothing
+            ButtonsEnabled()
+        End If
+        isLoading = False
+    End Sub
+
+    Private Sub cePopustPos_GotFocus(sender As Object, e As EventArgs) Handles cePopustPos.GotFocus
+        sender.SelectAll()
+        ' Captures the discount on entry so LostFocus can tell whether the user typed a new value
+        ' or only passed through.
+        oldValuePopustPos = CType(sender, DevExpress.XtraEditors.CalcEdit).EditValue
+    End Sub
+
+    ''' <summary>
+    ''' Leaving any price, discount or quantity field recalculates the item, so totals follow each
+    ''' edit.
+    ''' </summary>
+    Private Sub ceOVI_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cePopustPos.LostFocus
+        PreracunStavki(sender)
+    End Sub
+
+    Private Sub chkKolicina_CheckedChanged(sender As Object, e As EventArgs) Handles chkKolicina.CheckedChanged
+        If chkKolicina.Checked() Then
+            lblKolicina.Text = LR(2038)
+        Else
+            lblKolicina.Text = LR(929)
+        End If
+    End Sub
+
+    Private Sub lblSifra_Click(sender As Object, e As EventArgs) Handles lblSifra.Click
+        ' The item info form opens non-modal and only when a code has been entered.
+        If Not txtSifra.Text = "" Then
+            Dim oArtikal As New RMArtikalInfoForm
+            oArtikal.prosljedjenaSifra = txtSifra.Text
+            oArtikal.VrstaPoziva = VrstaPozivaEnum.Sifra
+            oArtikal.Show()
+        End If
+    End Sub
+
+    Private Sub ceKontroleStavke_GotFocus(sender As Object, e As EventArgs) _
+        Handles ceMPC.GotFocus, ceVPC.GotFocus, cePopust.GotFocus
+        ' The value on entry is kept so Validating recalculates only after a real change.
+        oldValue = CType(sender, DevExpress.XtraEditors.CalcEdit).EditValue
+        sender.SelectAll()
+    End Sub
+
+    Private Sub ceKontroleStavke_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) _
+        Handles ceMPC.Validating, ceVPC.Validating, cePopust.Validating
+        If oldValue <> CType(sender, DevExpress.XtraEditors.CalcEdit).EditValue Then PreracunStavki(sender)
+    End Sub
+
+    Private Sub ceKolicina_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles ceKolicina.Validating
+        Dim ceKol As DevExpress.XtraEditors.CalcEdit = CType(sender, DevExpress.XtraEditors.CalcEdit)
+        If ceKol.EditValue <> 0 Then
+            ' A checked box means the quantity was entered in packages.
+            If chkKolicina.Checked Then
+                ceKol.EditValue = classArtikal.VratiKolicinuPoPaketima(txtSifra.Text, ceKol.EditValue)
+            End If
+            PreracunStavki(ceKol)
+        End If
+        chkKolicina.Checked = False
+        lblKolicina.Text = LR(929, -1)
+    End Sub
 End Class
