@@ -278,4 +278,90 @@ Partial Public Class FaktureServisiForm
 
     Private Delegate Sub ComboDelegat()
     Private Delegate Sub DataDelegat(myDT As DataTable)
+
+    ''' <summary>
+    ''' Keeps the document date, the due date and the day count in step. Changing the date moves the
+    ''' due date to date + days. Changing the due date recomputes the days. Example: 10 days from
+    ''' the 1st gives a due date on the 11th. Picking the 25th then gives 24 days.
+    ''' </summary>
+    Private Sub deDatum_i_deDPO_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles deDPO.Validating, deDatum.Validating
+        Dim ctl As DevExpress.XtraEditors.DateEdit = CType(sender, DevExpress.XtraEditors.DateEdit)
+        If ctl.EditValue <> Nothing Then
+            ' A blank day count is treated as 0, so DateAdd always gets a number.
+            If String.IsNullOrWhiteSpace(txtDpoDani.Text) Then
+                txtDpoDani.Text = "0"
+            End If
+            If ctl.Name = "deDatum" Then
+                ProvjeriTekucuGodinu(ctl.EditValue)
+                deDPO.EditValue = DateAdd(DateInterval.Day, txtDpoDani.Text, deDatum.EditValue)
+
+            ElseIf ctl.Name = "deDPO" Then
+
+                ' The day count goes negative if the due date is set before the document date.
+                txtDpoDani.Text = DateDiff(DateInterval.Day, deDatum.EditValue, deDPO.EditValue)
+            End If
+        End If
+    End Sub
+
+    Private Sub txtDpoDani_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtDpoDani.Validating
+        Dim ctl As DevExpress.XtraEditors.TextEdit = CType(sender, DevExpress.XtraEditors.TextEdit)
+
+        If String.IsNullOrWhiteSpace(ctl.Text) Then
+            ctl.Text = "0"
+        End If
+        If Me.deDatum.EditValue <> Nothing Then
+            deDPO.EditValue = DateAdd(DateInterval.Day, txtDpoDani.Text, deDatum.EditValue)
+        End If
+    End Sub
+
+    Private Sub txtKupac_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtKupac.GotFocus
+        ' The value at focus time is stored, so Validating checks the partner again only when the
+        ' code has changed.
+        oldKupac = NullToPrazno(CType(sender, DevExpress.XtraEditors.TextEdit).EditValue)
+        sender.SelectAll()
+    End Sub
+
+    Private Sub TEXTKontrole_GotFocus(sender As Object, e As EventArgs) _
+        Handles deDPO.GotFocus, deDatum.GotFocus, txtDPODani.GotFocus
+        ' Selecting all on focus means typing replaces the old value.
+        sender.SelectAll()
+    End Sub
+
+    Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
+        Me.Close()
+    End Sub
+
+    Private Sub txtKupac_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles txtKupac.Validating
+        Dim txt As DevExpress.XtraEditors.TextEdit = CType(sender, DevExpress.XtraEditors.TextEdit)
+        If txt.Text = "" Then
+            Me.lbnKupac.Text = ""
+        Else
+            Me.cPartner = New classPartneri(txt.Text)
+            ' An empty Naziv means the code matched no partner, so the partner search opens prefilled
+            ' with the typed text.
+            If Me.cPartner.Naziv <> "" Then
+                Me.lbnKupac.Text = Me.cPartner.Naziv
+            Else
+                Dim fPar As New PartneriForm(1)
+                ' A leading "-" makes the search run by name instead of by code.
+                If txt.Text.StartsWith("-") Then
+                    fPar.VrstaPoziva = VrstaPozivaEnum.Naziv
+                End If
+                fPar.SetPartnerCallBack = New SetPartnerDelegat(AddressOf KupacCallback)
+                fPar.PosiljalacVrijednost = txt.Text
+                If fPar.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then
+                    txt.Text = ""
+                    Me.lbnKupac.Text = ""
+                    e.Cancel = True
+                End If
+                fPar.Close()
+            End If
+            Me.cPartner.Dispose()
+        End If
+    End Sub
+
+    Private Sub KupacCallback(ByVal sifra As String, ByVal Naziv As String)
+        txtKupac.Text = sifra
+        lbnKupac.Text = Naziv
+    End Sub
 End Class

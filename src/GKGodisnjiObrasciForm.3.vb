@@ -463,4 +463,25 @@ Partial Public Class GKGodisnjiObrasciForm
         ExcelGO.EndUpdate()
         Return True
     End Function
+
+    Private Sub GKGodisnjiObrasciForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.Text = myTitile
+        LoadFields()
+    End Sub
+
+    Private Sub btnSnimi_Click(sender As Object, e As EventArgs) Handles btnSnimi.Click
+        SaveFields()
+    End Sub
+
+    Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
+        Printaj()
+    End Sub
+
+    Private Sub btnExport_Click(sender As Object, e As EventArgs) Handles btnExport.Click
+        ExportExcelDevExpress()
+    End Sub
+
+    Private Sub btnIzlaz_Click(sender As Object, e As EventArgs) Handles btnIzlaz.Click
+        Me.Close()
+    End Sub
 End Class

@@ -313,4 +313,18 @@ Partial Public Class GKImportIzvoda
         End If
     End Sub
 #End Region
+
+    Private Sub btnBrowse_Click(sender As Object, e As EventArgs) Handles btnBrowse.Click
+        Using OFD As New OpenFileDialog
+            OFD.Multiselect = False
+            If OFD.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+            txtDatoteka.Text = OFD.FileName
+        End Using
+        ' The statement is read from the chosen file as the selected bank's format.
+        PrikaziGridNakonOdabiraFajla()
+    End Sub
+
+    Private Sub btnIzlaz_Click(sender As Object, e As EventArgs) Handles btnIzlaz.Click
+        Me.Close()
+    End Sub
 End Class

@@ -374,4 +374,28 @@ Partial Public Class KalkulacijeForm
             GLETenderi.TabStop = False
         End If
     End Sub
+
+    Private Sub LayoutControlStavki_ShowCustomization(sender As Object, e As EventArgs) Handles LayoutControlStavki.ShowCustomization
+        ' Set as soon as the customization window opens, so the item layout is saved on closing.
+        bMijenjaoLayoutStavki = True
+    End Sub
+
+    Private Sub btnPopustiA_Click(sender As Object, e As EventArgs) Handles btnPopustiA.Click
+        Using wForma As New FakturePopustiForm
+            ' The Tag holds the discount percentages in database format and AccessibleDescription the
+            ' discount names, as RucniResetPopusta keeps them.
+            wForma.myPopusti = txtPopustRacunicaA.Tag
+            wForma.myPopustiOpis = txtPopustRacunicaA.Properties.AccessibleDescription
+            wForma.SetPopustiCallBack = AddressOf PopustiDetaljiCallBack
+            wForma.ShowDialog()
+        End Using
+    End Sub
+
+    Private Sub PopustiDetaljiCallBack(ByVal nazivi As String, ByVal popusti As String, ByVal TotalPopust As Decimal)
+        cePopustPosA.EditValue = FMDec(TotalPopust, 2)
+        txtPopustRacunicaA.Properties.AccessibleDescription = nazivi
+        txtPopustRacunicaA.Text = classPolitike.BazaToDisplay_Broj(popusti)
+        txtPopustRacunicaA.Tag = popusti
+        PreracunStavki(cePopustPosA)
+    End Sub
 End Class

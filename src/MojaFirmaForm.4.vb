@@ -329,4 +329,37 @@ Partial Public Class MojaFirmaForm
     sender.SelectAll()
   End Sub
 
+    Private Sub txtGenerickiPartner_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles txtGenerickiPartner.Validating
+        Dim txt As DevExpress.XtraEditors.TextEdit = CType(sender, DevExpress.XtraEditors.TextEdit)
+        If txt.Text = "" Then
+            Me.lbnGenerickiPartner.Text = ""
+        Else
+            Me.cPartner = New classPartneri(txt.Text)
+            ' An empty Naziv means the code matched no partner, so the partner search opens prefilled
+            ' with the typed text.
+            If Me.cPartner.Naziv <> "" Then
+                Me.lbnGenerickiPartner.Text = Me.cPartner.Naziv
+            Else
+                Dim fPar As New PartneriForm(1)
+                ' A leading "-" makes the search run by name instead of by code.
+                If txt.Text.StartsWith("-") Then
+                    fPar.VrstaPoziva = VrstaPozivaEnum.Naziv
+                End If
+                fPar.SetPartnerCallBack = New SetPartnerDelegat(AddressOf GenerickiPartnerCallback)
+                fPar.PosiljalacVrijednost = txt.Text
+                If fPar.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then
+                    txt.Text = ""
+                    Me.lbnGenerickiPartner.Text = ""
+                    e.Cancel = True
+                End If
+                fPar.Close()
+            End If
+            Me.cPartner.Dispose()
+        End If
+    End Sub
+
+    Private Sub GenerickiPartnerCallback(ByVal sifra As String, ByVal Naziv As String)
+        txtGenerickiPartner.Text = sifra
+        lbnGenerickiPartner.Text = Naziv
+    End Sub
 End Class

@@ -508,4 +508,27 @@ Partial Public Class GKDnevniForm
         End If
     End Sub
 
+    Private Sub cm_Opening(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles cm.Opening
+        ' A journal line without a document can get one; a line with a document can be opened or have it removed.
+        Dim myview As DevExpress.XtraGrid.Views.Base.ColumnView = GCC.FocusedView
+        If NullToPrazno(myview.GetRowCellValue(myview.FocusedRowHandle, colGKM_DDC)) = "" Then
+            cm_new.Enabled = True
+            cm_view.Enabled = False
+            cm_new_temp.Enabled = True
+            cm_brisi.Enabled = False
+        Else
+            cm_new.Enabled = False
+            cm_view.Enabled = True
+            cm_new_temp.Enabled = False
+            cm_brisi.Enabled = True
+        End If
+    End Sub
+
+    Private Sub cm_view_Click(sender As Object, e As EventArgs) Handles cm_view.Click
+        Dim myview As DevExpress.XtraGrid.Views.Base.ColumnView = GCC.FocusedView
+        Dim docStr As String = NullToPrazno(myview.GetRowCellValue(myview.FocusedRowHandle, colGKM_DDC))
+        If Not String.IsNullOrWhiteSpace(docStr) Then
+            classDocumentManager.Open(docStr)
+        End If
+    End Sub
 End Class
