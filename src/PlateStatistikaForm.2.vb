@@ -97,4 +97,20 @@ Partial Public Class PlateStatistikaForm
 
     End Sub
 
+    Private Sub PlateStatistikaForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        PopulateLookupIzvjestaja()
+    End Sub
+
+    Private Sub PrintableComponent_CreateReportHeaderArea(sender As Object, e As DevExpress.XtraPrinting.CreateAreaEventArgs) _
+        Handles PrintableComponent1.CreateReportHeaderArea, PrintableComponent2.CreateReportHeaderArea, PrintableComponent3.CreateReportHeaderArea,
+            PrintableComponent4.CreateReportHeaderArea
+        ' The screen title is centred in a box half the page wide; the firm name sits top left.
+        Dim textH As DevExpress.XtraPrinting.TextBrick = e.Graph.DrawString(Me.Text, Color.Navy, New RectangleF(e.Graph.ClientPageSize.Width \ 4 + 40, 0, e.Graph.ClientPageSize.Width \ 2, 40), DevExpress.XtraPrinting.BorderSide.None)
+        textH.Font = New Font("Tahoma", 14, FontStyle.Bold)
+        textH.StringFormat = New DevExpress.XtraPrinting.BrickStringFormat(StringAlignment.Center)
+        
+        Dim textF As DevExpress.XtraPrinting.TextBrick = e.Graph.DrawString(GetFirma.FirmaIme, Color.Black, New RectangleF(0, 0, 150, 25), DevExpress.XtraPrinting.BorderSide.None)
+        textF.Font = New Font("Tahoma", 8.25, FontStyle.Regular)
+        textF.StringFormat = New DevExpress.XtraPrinting.BrickStringFormat(StringAlignment.Near)
+    End Sub
 End Class

@@ -486,4 +486,17 @@ Partial Public Class RealUgovoriForm
         ceIznos.EditValue = FormatNumber(0, 2)
         cboVrstaFakturisanja2.EditValue = 0
     End Sub
+
+    Private Sub GWOstale_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles GWOstale.KeyDown
+        If e.KeyCode = Keys.Enter Then IzmjeniOstale()
+    End Sub
+
+    Private Sub GWOstale_RowClick(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowClickEventArgs) Handles GWOstale.RowClick
+        If e.Button = MouseButtons.Left And e.Clicks >= 2 Then
+            ' Negative handles in the DevExpress grid belong to group and special rows, not data rows.
+            If e.RowHandle >= 0 Then
+                IzmjeniOstale()
+            End If
+        End If
+    End Sub
 End Class

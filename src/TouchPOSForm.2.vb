@@ -226,7 +226,7 @@ Partial Public Class TouchPOSForm
         End If
     End Sub
 
-    Private Sub fswIn_Changed(ByVal sender As Object, ByVal e As System.IO.FileSystemEventArgs)
+    Private Sub fswIn_Changed(ByVal sender As Object, ByVal e As System.IO.FileSystemEventArgs) Handles fswIn.Changed
         Dim errorGreska As Boolean = False
         Dim uspjesnoSnimljenBF As Boolean = False
         ' The printer may still be writing the reply file when the watcher fires, so the handler
@@ -446,7 +446,7 @@ Partial Public Class TouchPOSForm
         End If
     End Sub
 
-    Private Sub fswIn_Renamed(ByVal sender As Object, ByVal e As System.IO.RenamedEventArgs)
+    Private Sub fswIn_Renamed(ByVal sender As Object, ByVal e As System.IO.RenamedEventArgs) Handles fswIn.Renamed
         Dim vrijemePrint As DateTime = Now
         vrijemePrint = vrijemePrint.AddMilliseconds(300)
         Do Until Now >= vrijemePrint

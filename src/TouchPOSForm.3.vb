@@ -818,4 +818,8 @@ Partial Public Class TouchPOSForm
 
         End If
     End Sub
+
+    Private Sub btnIzlaz_Click(sender As Object, e As EventArgs) Handles btnIzlaz.Click
+        Me.Close()
+    End Sub
 End Class
