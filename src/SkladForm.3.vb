@@ -103,7 +103,7 @@ Partial Public Class SkladForm
             Me.cP.Dispose()
         End If
     End Sub
-    Private Sub txtPromoPartner_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub txtPromoPartner_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtPromoPartner.Validating
         Dim txt As DevExpress.XtraEditors.TextEdit = CType(sender, DevExpress.XtraEditors.TextEdit)
         If txt.Text = "" Then
             Me.lbnPromoPartner.Text = ""
@@ -170,7 +170,7 @@ Partial Public Class SkladForm
         ' which waits until binding completes.
         Me.Invoke(mDel, New Object() {dt})
     End Sub
-    Private Sub btnAkcijskiKuponi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnAkcijskiKuponi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAkcijskiKuponi.Click
         ' A value of 1 means online. The promotions form opens as a non-modal MDI child for this
         ' warehouse.
         If gOnlineOffLine = 1 Then
@@ -284,5 +284,17 @@ Partial Public Class SkladForm
     Private Sub imgFooter_ImageChanged(sender As Object, e As EventArgs) Handles imgFooter.ImageChanged
         ' The footer picture is saved only when this flag is set.
         bSlikaFooterPromjenjena = True
+    End Sub
+
+    Private Sub PrintableComponent1_CreateReportHeaderArea(sender As Object, e As DevExpress.XtraPrinting.CreateAreaEventArgs) _
+        Handles PrintableComponent1.CreateReportHeaderArea
+        ' The screen title is centred in a box half the page wide; the firm name sits top left.
+        Dim textH As DevExpress.XtraPrinting.TextBrick = e.Graph.DrawString(Me.Text, Color.Navy, New RectangleF(e.Graph.ClientPageSize.Width \ 4 + 40, 0, e.Graph.ClientPageSize.Width \ 2, 40), DevExpress.XtraPrinting.BorderSide.None)
+        textH.Font = New Font("Tahoma", 14, FontStyle.Bold)
+        textH.StringFormat = New DevExpress.XtraPrinting.BrickStringFormat(StringAlignment.Center)
+        
+        Dim textF As DevExpress.XtraPrinting.TextBrick = e.Graph.DrawString(GetFirma.FirmaIme, Color.Black, New RectangleF(0, 0, 150, 25), DevExpress.XtraPrinting.BorderSide.None)
+        textF.Font = New Font("Tahoma", 8.25, FontStyle.Regular)
+        textF.StringFormat = New DevExpress.XtraPrinting.BrickStringFormat(StringAlignment.Near)
     End Sub
 End Class
