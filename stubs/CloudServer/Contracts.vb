@@ -78,7 +78,10 @@ Public Class Contracts
 
     Public Function Nadji(akcija As String) As Operacija
         Dim op As Operacija = Nothing
-        _poAkciji.TryGetValue(akcija, op)
+        If Not _poAkciji.TryGetValue(akcija, op) AndAlso akcija.All(Function(z) AscW(z) < 256) Then
+            ' The SOAPAction header is read as Latin-1; an action with letters such as š was sent in UTF-8.
+            _poAkciji.TryGetValue(Text.Encoding.UTF8.GetString(Text.Encoding.GetEncoding(28591).GetBytes(akcija)), op)
+        End If
         Return op
     End Function
 

@@ -103,6 +103,12 @@ Public Class Server
                     Dim el As XmlElement = Nothing
                     z.Elementi.TryGetValue(c.Item1, el)
                     u(c.Item1) = Soap.Vrijednost(el, c.Item3, op.XmlFormat)
+                    ' A data contract body (e.g. XRequestBody) gives its members as the operation's own.
+                    If u(c.Item1) IsNot Nothing AndAlso c.Item3.GetCustomAttribute(Of Runtime.Serialization.DataContractAttribute)() IsNot Nothing Then
+                        For Each f In c.Item3.GetFields(BindingFlags.Public Or BindingFlags.Instance)
+                            u(f.Name) = f.GetValue(u(c.Item1))
+                        Next
+                    End If
                 Next
             Else
                 Dim el As XmlElement = Nothing

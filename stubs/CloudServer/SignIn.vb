@@ -28,7 +28,7 @@ Public Class SignIn
     ''' <summary>Answers the operations that this stand-in serves itself; Nothing for the others.</summary>
     Public Function Obradi(op As Operacija, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
         Dim izlaz As New Dictionary(Of String, Object)
-        Dim u = Function(ime As String) If(ulaz.ContainsKey(ime) AndAlso ulaz(ime) IsNot Nothing, CStr(ulaz(ime)), "")
+        Dim u = Function(ime As String) If(ulaz.ContainsKey(ime) AndAlso ulaz(ime) IsNot Nothing, Convert.ToString(ulaz(ime)), "")
         Select Case op.Contract
             Case "ICloudLicence"
                 ' The licence server always refuses: no licence option, nothing saved, no company list.

@@ -3,6 +3,7 @@
 ' Obrazac1450_Snimi, _Load, _Grid and _Brisi are one family); reads give back what was kept, deletes
 ' remove it, and a save that returns an id gives the next free one.
 Imports System.IO
+Imports System.Reflection
 
 Public Enum VrstaOperacije
     Citanje
@@ -14,7 +15,7 @@ Public Class Store
 
     Private Shared ReadOnly Brisanja As String() = {"Obrisi", "Brisi", "Delete", "Remove", "Izbrisi"}
     Private Shared ReadOnly Snimanja As String() = {"Snimi", "Save", "Insert", "Update", "Izmjeni", "Dodaj", "Add", "Set", "Upisi", "Kreiraj", "Create", "Spremi"}
-    Private Shared ReadOnly Citanja As String() = {"Get", "Load", "Grid", "Lista", "Populate", "Popis", "Read", "Ucitaj", "Vrati", "Prikazi", "Show", "Daj", "Select"}
+    Private Shared ReadOnly Citanja As String() = {"Get", "Load", "Refresh", "Grid", "Lista", "Populate", "Popis", "Read", "Ucitaj", "Vrati", "Prikazi", "Show", "Daj", "Select"}
 
     ' company -> family -> kept data
     Private ReadOnly _podaci As New Dictionary(Of String, Dictionary(Of String, DataSet))(StringComparer.OrdinalIgnoreCase)
@@ -83,9 +84,9 @@ Public Class Store
         Dim firma = ulaz.Where(Function(p) p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) >= 0 AndAlso TypeOf p.Value Is String).Select(Function(p) CStr(p.Value)).FirstOrDefault()
         If firma Is Nothing Then firma = ""
         ' The values sent (not the ByRef ones, which come back): scalars filter a read or a delete, and a save of scalars alone keeps them.
-        Dim poslani = op.Params.Where(Function(p) Not p.IsByRef).Select(Function(p) p.Name).ToList()
-        Dim skalari = ulaz.Where(Function(p) poslani.Contains(p.Key) AndAlso p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) < 0 AndAlso p.Value IsNot Nothing AndAlso (TypeOf p.Value Is String OrElse p.Value.GetType().IsPrimitive OrElse TypeOf p.Value Is Decimal OrElse TypeOf p.Value Is Guid)).ToList()
-        Dim filteri = skalari.Where(Function(p) Not TypeOf p.Value Is Boolean AndAlso Not {"", "-1", "0"}.Contains(CStr(p.Value))).ToList()
+        Dim povratni = op.Params.Where(Function(p) p.IsByRef).Select(Function(p) p.Name).ToList()
+        Dim skalari = ulaz.Where(Function(p) Not povratni.Contains(p.Key) AndAlso p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) < 0 AndAlso p.Value IsNot Nothing AndAlso (TypeOf p.Value Is String OrElse p.Value.GetType().IsPrimitive OrElse TypeOf p.Value Is Decimal OrElse TypeOf p.Value Is Guid)).ToList()
+        Dim filteri = skalari.Where(Function(p) Not TypeOf p.Value Is Boolean AndAlso Not {"", "-1", "0"}.Contains(Convert.ToString(p.Value))).ToList()
         Dim izlaz As New Dictionary(Of String, Object)
         SyncLock _lock
             Dim id As Object = Nothing
@@ -172,16 +173,16 @@ Public Class Store
             Dim kljuc = r(0)
             If IsNumeric(ulaz.Columns(0).DataType) AndAlso (IsDBNull(kljuc) OrElse CLng(kljuc) <= 0) Then
                 brojac += 1
-                noviKljucevi(imeKljuca & "|" & CStr(If(IsDBNull(kljuc), "", kljuc))) = brojac
+                noviKljucevi(imeKljuca & "|" & Convert.ToString(kljuc)) = brojac
                 kljuc = brojac
             End If
-            Dim postojeci = If(IsDBNull(kljuc), Nothing, t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) CStr(x(0)) = CStr(kljuc)))
+            Dim postojeci = If(IsDBNull(kljuc), Nothing, t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x(0)) = Convert.ToString(kljuc)))
             Dim novi = If(postojeci, t.NewRow())
             For Each c As DataColumn In ulaz.Columns
                 If Not t.Columns.Contains(c.ColumnName) Then Continue For
                 Dim v = r(c)
                 Dim nov As Object = Nothing
-                If c.Ordinal > 0 AndAlso noviKljucevi.TryGetValue(c.ColumnName & "|" & CStr(If(IsDBNull(v), "", v)), nov) Then v = nov
+                If c.Ordinal > 0 AndAlso noviKljucevi.TryGetValue(c.ColumnName & "|" & Convert.ToString(v), nov) Then v = nov
                 novi(c.ColumnName) = v
             Next
             novi(0) = kljuc
@@ -203,7 +204,7 @@ Public Class Store
             End If
         Next
         If vazeci.Count = 0 Then Return If(svi, t.Rows.Cast(Of DataRow)().ToList(), New List(Of DataRow))
-        Return t.Rows.Cast(Of DataRow)().Where(Function(r) vazeci.All(Function(f) String.Equals(CStr(If(IsDBNull(r(f.Key)), "", r(f.Key))), CStr(f.Value), StringComparison.OrdinalIgnoreCase))).ToList()
+        Return t.Rows.Cast(Of DataRow)().Where(Function(r) vazeci.All(Function(f) String.Equals(Convert.ToString(r(f.Key)), Convert.ToString(f.Value), StringComparison.OrdinalIgnoreCase))).ToList()
     End Function
 
     ''' <summary>A copy of the kept data with the rows that the read's filters name; at least one table, since callers index Tables(0).</summary>
@@ -225,7 +226,7 @@ Public Class Store
     Private Function Napravi(t As Type, ime As String, pogled As DataSet, vrsta As VrstaOperacije, id As Object, Optional poslano As Object = Nothing) As Object
         If t Is GetType(String) Then
             ' ByRef messages stay empty on success; other ByRef strings keep what the caller sent.
-            If ime = "Result" OrElse ime.IndexOf("mess", StringComparison.OrdinalIgnoreCase) >= 0 OrElse ime.IndexOf("msg", StringComparison.OrdinalIgnoreCase) >= 0 OrElse ime.IndexOf("poruk", StringComparison.OrdinalIgnoreCase) >= 0 OrElse ime.IndexOf("gresk", StringComparison.OrdinalIgnoreCase) >= 0 OrElse ime.IndexOf("err", StringComparison.OrdinalIgnoreCase) >= 0 Then Return ""
+            If ime.EndsWith("Result") OrElse ime.IndexOf("odgovor", StringComparison.OrdinalIgnoreCase) >= 0 OrElse ime.IndexOf("mess", StringComparison.OrdinalIgnoreCase) >= 0 OrElse ime.IndexOf("msg", StringComparison.OrdinalIgnoreCase) >= 0 OrElse ime.IndexOf("poruk", StringComparison.OrdinalIgnoreCase) >= 0 OrElse ime.IndexOf("gresk", StringComparison.OrdinalIgnoreCase) >= 0 OrElse ime.IndexOf("err", StringComparison.OrdinalIgnoreCase) >= 0 Then Return ""
             Return If(poslano, "")
         End If
         If t Is GetType(DataSet) OrElse t.IsSubclassOf(GetType(DataSet)) Then
@@ -253,8 +254,15 @@ Public Class Store
             Return o
         End If
         If t.IsValueType Then Return Activator.CreateInstance(t)
-        If t.GetConstructor(Type.EmptyTypes) IsNot Nothing Then Return Activator.CreateInstance(t)
-        Return Nothing
+        If t.GetConstructor(Type.EmptyTypes) Is Nothing Then Return Nothing
+        Dim objekat = Activator.CreateInstance(t)
+        If t.GetCustomAttribute(Of Runtime.Serialization.DataContractAttribute)() IsNot Nothing Then
+            ' A data contract body (e.g. XResponseBody): its DataSets, tables, bytes and strings as the operation's own.
+            For Each f In t.GetFields(BindingFlags.Public Or BindingFlags.Instance).Where(Function(x) {GetType(DataSet), GetType(DataTable), GetType(Byte()), GetType(String)}.Contains(x.FieldType))
+                f.SetValue(objekat, Napravi(f.FieldType, f.Name, pogled, vrsta, id))
+            Next
+        End If
+        Return objekat
     End Function
 
 End Class
