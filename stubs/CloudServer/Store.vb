@@ -1,6 +1,7 @@
 ' Stand-in cloud server: what it answers comes from what callers sent. DataSets and tables that an
 ' operation receives are kept per company under the operation's family (the name without its verb:
-' Obrazac1450_Snimi, _Load, _Grid and _Brisi are one family); reads give back what was kept, deletes
+' Obrazac1450_Snimi, _Load, _Grid and _Brisi are one family); reads give back what was kept, filtered
+' by the values they pass (a column of the same name, or an id against the first column), deletes
 ' remove it, and a save that returns an id gives the next free one.
 Imports System.IO
 Imports System.Reflection
@@ -87,6 +88,8 @@ Public Class Store
         Dim povratni = op.Params.Where(Function(p) p.IsByRef).Select(Function(p) p.Name).ToList()
         Dim skalari = ulaz.Where(Function(p) Not povratni.Contains(p.Key) AndAlso p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) < 0 AndAlso p.Value IsNot Nothing AndAlso (TypeOf p.Value Is String OrElse p.Value.GetType().IsPrimitive OrElse TypeOf p.Value Is Decimal OrElse TypeOf p.Value Is Guid)).ToList()
         Dim filteri = skalari.Where(Function(p) Not TypeOf p.Value Is Boolean AndAlso Not {"", "-1", "0"}.Contains(Convert.ToString(p.Value))).ToList()
+        ' A delete or a read of one record (Load, Get ...) takes an id that names no column as the key (first column).
+        Dim poKljucu = vrsta = VrstaOperacije.Brisanje OrElse {"Load", "Get", "Ucitaj", "Vrati", "Daj"}.Any(Function(g) op.Name.IndexOf(g, StringComparison.OrdinalIgnoreCase) >= 0)
         Dim izlaz As New Dictionary(Of String, Object)
         SyncLock _lock
             Dim id As Object = Nothing
@@ -118,19 +121,24 @@ Public Class Store
                 Dim ds = Kept(firma, porodica, False)
                 If ds IsNot Nothing Then
                     For Each t As DataTable In ds.Tables
-                        For Each r In Odabrani(t, filteri, filteri.Count = 0)
+                        For Each r In Odabrani(t, filteri, Kljuc(ds, poKljucu), filteri.Count = 0)
                             t.Rows.Remove(r)
                         Next
                     Next
                 End If
             End If
-            Dim pogled = NapraviPogled(Kept(firma, porodica, False), porodica, If(vrsta = VrstaOperacije.Citanje, filteri, New List(Of KeyValuePair(Of String, Object))))
+            Dim pogled = NapraviPogled(Kept(firma, porodica, False), porodica, If(vrsta = VrstaOperacije.Citanje, filteri, New List(Of KeyValuePair(Of String, Object))), Kljuc(Kept(firma, porodica, False), poKljucu))
             If op.ReturnType IsNot Nothing Then izlaz("") = Napravi(op.ReturnType, "Result", pogled, vrsta, id)
             For Each p In op.Params.Where(Function(x) x.IsByRef)
                 izlaz(p.Name) = Napravi(p.Type, p.Name, pogled, vrsta, id, ulaz(p.Name))
             Next
         End SyncLock
         Return izlaz
+    End Function
+
+    Private Shared Function Kljuc(ds As DataSet, poKljucu As Boolean) As String
+        If Not poKljucu OrElse ds Is Nothing OrElse ds.Tables.Count = 0 OrElse ds.Tables(0).Columns.Count = 0 Then Return Nothing
+        Return ds.Tables(0).Columns(0).ColumnName
     End Function
 
     Private Shared Function NajveciId(ds As DataSet) As Integer
@@ -193,14 +201,14 @@ Public Class Store
         Return prvi
     End Function
 
-    ''' <summary>The rows that the filters name: a filter matches the column of its name, or else, for an id (a name ending in ID), the first column.</summary>
-    Private Shared Function Odabrani(t As DataTable, filteri As List(Of KeyValuePair(Of String, Object)), svi As Boolean) As List(Of DataRow)
+    ''' <summary>The rows that the filters name: a filter matches the column of its name, or else an id (a name ending in ID) matches the key column (the first column of the family's first table), where given.</summary>
+    Private Shared Function Odabrani(t As DataTable, filteri As List(Of KeyValuePair(Of String, Object)), kljuc As String, svi As Boolean) As List(Of DataRow)
         Dim vazeci As New List(Of KeyValuePair(Of String, Object))
         For Each f In filteri
             If t.Columns.Contains(f.Key) Then
                 vazeci.Add(f)
-            ElseIf f.Key.EndsWith("ID", StringComparison.OrdinalIgnoreCase) AndAlso t.Columns.Count > 0 Then
-                vazeci.Add(New KeyValuePair(Of String, Object)(t.Columns(0).ColumnName, f.Value))
+            ElseIf kljuc IsNot Nothing AndAlso f.Key.EndsWith("ID", StringComparison.OrdinalIgnoreCase) AndAlso t.Columns.Contains(kljuc) Then
+                vazeci.Add(New KeyValuePair(Of String, Object)(kljuc, f.Value))
             End If
         Next
         If vazeci.Count = 0 Then Return If(svi, t.Rows.Cast(Of DataRow)().ToList(), New List(Of DataRow))
@@ -208,12 +216,12 @@ Public Class Store
     End Function
 
     ''' <summary>A copy of the kept data with the rows that the read's filters name; at least one table, since callers index Tables(0).</summary>
-    Private Shared Function NapraviPogled(ds As DataSet, porodica As String, filteri As List(Of KeyValuePair(Of String, Object))) As DataSet
+    Private Shared Function NapraviPogled(ds As DataSet, porodica As String, filteri As List(Of KeyValuePair(Of String, Object)), kljuc As String) As DataSet
         Dim kopija As New DataSet(If(ds Is Nothing, porodica, ds.DataSetName))
         If ds IsNot Nothing Then
             For Each t As DataTable In ds.Tables
                 Dim nova = t.Clone()
-                For Each r In Odabrani(t, filteri, True)
+                For Each r In Odabrani(t, filteri, kljuc, True)
                     nova.ImportRow(r)
                 Next
                 kopija.Tables.Add(nova)

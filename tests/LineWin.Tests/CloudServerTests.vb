@@ -86,24 +86,30 @@ Public Class CloudServerTests
     End Sub
 
     <Fact>
-    Public Sub SavedRowIsReadBackWithItsNewId()
-        Dim ds As New DataSet("Osnovice")
-        Dim t As DataTable = ds.Tables.Add("Osnovice")
-        t.Columns.Add("PLOS_ID", GetType(Integer))
-        t.Columns.Add("PLOS_NAZIV", GetType(String))
-        t.Columns.Add("PLOS_TIP", GetType(Integer))
-        t.Rows.Add(0, "Topli obrok", 1)
-        Dim c As New SolreRel.SolreRelClient
-        c.Endpoint.Address = New EndpointAddress(baseAddress & "bl/SolreRel.svc")
+    Public Sub SavedRowsAreReadBackByTheirNewIds()
+        Dim c As New CloudRealEstate.CloudRealClient
+        c.Endpoint.Address = New EndpointAddress(baseAddress & "bl/CloudReal.svc")
         Dim sMessage As String = "x"
-        Dim id As Integer = c.OsnoviceSifrarnik_Snimi(Firma, ds, True, sMessage)
+        Dim prvi As Integer = c.Ugovori_Snimi(Firma, Ugovor("U-1/2026"), True, sMessage)
         Assert.Equal("", sMessage)
-        Assert.True(id > 0)
-        Dim procitano As DataTable = c.OsnoviceSifrarnik_PopulateGrid(Firma, sMessage).Tables(0)
+        Dim drugi As Integer = c.Ugovori_Snimi(Firma, Ugovor("U-2/2026"), True, sMessage)
+        Assert.NotEqual(prvi, drugi)
+        Dim procitano As DataTable = c.Ugovori_Load(Firma, drugi, "ba", sMessage).Tables(0)
         c.Close()
         Assert.Equal("", sMessage)
-        Assert.Equal(id, CInt(procitano.Rows(0)("PLOS_ID")))
-        Assert.Equal("Topli obrok", procitano.Rows(0)("PLOS_NAZIV"))
+        Assert.Equal(1, procitano.Rows.Count)
+        Assert.Equal(drugi, CInt(procitano.Rows(0)("UG_ID")))
+        Assert.Equal("U-2/2026", procitano.Rows(0)("UG_Broj"))
     End Sub
+
+    ' A new contract as the form sends it: the id is not given yet.
+    Private Shared Function Ugovor(ByVal broj As String) As DataSet
+        Dim ds As New DataSet("Ugovori")
+        Dim t As DataTable = ds.Tables.Add("Ugovori")
+        t.Columns.Add("UG_ID", GetType(Integer))
+        t.Columns.Add("UG_Broj", GetType(String))
+        t.Rows.Add(0, broj)
+        Return ds
+    End Function
 
 End Class
