@@ -5,6 +5,10 @@ Imports System.ServiceModel
 Imports ICSharpCode.SharpZipLib.Zip
 Imports LineWin
 
+' Mono's WCF reads the client configuration without a lock, so clients built from app.config on two test
+' threads at once can fail ("Collection was modified"); the test classes run one after another.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ' The stand-in cloud server (stubs/CloudServer), started in the test on a free port of 127.0.0.1 and called
 ' through the program's own client classes, built from app.config as the callers build them.
 Public Class CloudServerTests
