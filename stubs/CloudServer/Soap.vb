@@ -43,11 +43,22 @@ Public Module Soap
 
     Private Const XSI As String = "http://www.w3.org/2001/XMLSchema-instance"
 
+    ' An XmlSerializer with its own root is built anew for every call unless it is kept.
+    Private ReadOnly _serializeri As New Dictionary(Of String, XmlSerializer)
+
+    Private Function Serializer(t As Type, ime As String, ns As String) As XmlSerializer
+        Dim kljuc = t.AssemblyQualifiedName & "|" & ime & "|" & ns
+        SyncLock _serializeri
+            If Not _serializeri.ContainsKey(kljuc) Then _serializeri(kljuc) = New XmlSerializer(t, New XmlRootAttribute(ime) With {.Namespace = ns})
+            Return _serializeri(kljuc)
+        End SyncLock
+    End Function
+
     Public Function Vrijednost(el As XmlElement, t As Type, xmlFormat As Boolean) As Object
         If el Is Nothing OrElse el.GetAttribute("nil", XSI) = "true" Then Return Nothing
         Try
             If xmlFormat Then
-                Dim xs As New XmlSerializer(t, New XmlRootAttribute(el.LocalName) With {.Namespace = el.NamespaceURI})
+                Dim xs = Serializer(t, el.LocalName, el.NamespaceURI)
                 Return xs.Deserialize(New XmlNodeReader(el))
             End If
             Return New DataContractSerializer(t).ReadObject(New XmlNodeReader(el), False)
@@ -59,7 +70,7 @@ Public Module Soap
 
     Public Sub Pisi(w As XmlWriter, ime As String, ns As String, t As Type, vrijednost As Object, xmlFormat As Boolean)
         If xmlFormat Then
-            Dim xs As New XmlSerializer(t, New XmlRootAttribute(ime) With {.Namespace = ns})
+            Dim xs = Serializer(t, ime, ns)
             xs.Serialize(w, vrijednost)
         Else
             Dim dcs As New DataContractSerializer(t, ime, ns)
