@@ -105,7 +105,7 @@ Public Class Store
                     podaci.Add(red)
                 End If
             End If
-            If podaci.Count > 0 Then
+            If podaci.Count > 0 AndAlso vrsta <> VrstaOperacije.Brisanje Then
                 Dim kljuc = firma & "|" & porodica
                 Dim ds = Kept(firma, porodica, True)
                 Dim brojac = Math.Max(If(_brojaci.ContainsKey(kljuc), _brojaci(kljuc), 0), NajveciId(ds))
@@ -121,8 +121,19 @@ Public Class Store
                 Dim ds = Kept(firma, porodica, False)
                 If ds IsNot Nothing Then
                     For Each t As DataTable In ds.Tables
-                        For Each r In Odabrani(t, filteri, Kljuc(ds, poKljucu), filteri.Count = 0)
+                        For Each r In Odabrani(t, filteri, Kljuc(ds, poKljucu), filteri.Count = 0 AndAlso podaci.Count = 0)
                             t.Rows.Remove(r)
+                        Next
+                    Next
+                    ' Rows sent to a delete name the kept rows of their table by key (first column).
+                    For Each v In podaci
+                        For Each ulazna In If(TypeOf v Is DataSet, CType(v, DataSet).Tables.Cast(Of DataTable)().ToArray(), {CType(v, DataTable)})
+                            Dim t = ds.Tables(ulazna.TableName)
+                            If t Is Nothing OrElse ulazna.Columns.Count = 0 Then Continue For
+                            Dim kljucevi = ulazna.Rows.Cast(Of DataRow)().Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) Convert.ToString(r(0))).ToList()
+                            For Each r In t.Rows.Cast(Of DataRow)().Where(Function(x) kljucevi.Contains(Convert.ToString(x(0)))).ToList()
+                                t.Rows.Remove(r)
+                            Next
                         Next
                     Next
                 End If
