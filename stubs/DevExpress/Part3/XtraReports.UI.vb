@@ -46,11 +46,10 @@ Namespace DevExpress.XtraReports.UI
 
         Public Property LocationFloat As DevExpress.Utils.PointFloat
             Get
-                Return CType(Activator.CreateInstance(GetType(DevExpress.Utils.PointFloat), X, Y), DevExpress.Utils.PointFloat)
+                Return New DevExpress.Utils.PointFloat(X, Y)
             End Get
             Set(value As DevExpress.Utils.PointFloat)
-                Dim p As Object = value
-                X = CSng(p.X) : Y = CSng(p.Y)
+                X = value.X : Y = value.Y
             End Set
         End Property
 
