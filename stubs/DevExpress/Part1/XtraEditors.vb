@@ -20,7 +20,6 @@ Namespace DevExpress.XtraEditors
     End Enum
 
     Public Enum ImageLocation
-        [Default]
         [MiddleCenter]
         [MiddleLeft]
         [TopCenter]
@@ -537,13 +536,19 @@ Namespace DevExpress.XtraEditors
             End Using
         End Sub
 
+        Private _onArrow As Boolean
+
+        Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            _onArrow = e.Button = MouseButtons.Left AndAlso e.X >= Width - ArrowWidth
+            MyBase.OnMouseDown(e)
+        End Sub
+
         Protected Overrides Sub OnClick(e As EventArgs)
-            If DropDownControl IsNot Nothing Then
-                Dim pos = PointToClient(Control.MousePosition)
-                If pos.X >= Width - ArrowWidth AndAlso ClientRectangle.Contains(pos) Then
-                    ShowDropDown()
-                    Return
-                End If
+            Dim onArrow = _onArrow
+            _onArrow = False
+            If onArrow AndAlso DropDownControl IsNot Nothing Then
+                ShowDropDown()
+                Return
             End If
             MyBase.OnClick(e)
         End Sub
@@ -775,7 +780,7 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub OnGotFocus(e As EventArgs)
             Dim f = Properties.AppearanceFocused
-            If f.Options.UseBackColor AndAlso Not f.BackColor.IsEmpty Then MyBase.BackColor = f.BackColor
+            If f.Options.UseBackColor AndAlso Not f.BackColor.IsEmpty AndAlso f.BackColor.A = 255 Then MyBase.BackColor = f.BackColor
             MyBase.OnGotFocus(e)
         End Sub
 
@@ -785,10 +790,11 @@ Namespace DevExpress.XtraEditors
             MyBase.OnLostFocus(e)
         End Sub
 
+        ' A text box cannot be see-through: a transparent colour leaves it its own.
         Private Sub ApplyBackColor()
             Dim c = Properties.Appearance.BackColor
             If [ReadOnly] AndAlso Not Properties.AppearanceReadOnly.BackColor.IsEmpty Then c = Properties.AppearanceReadOnly.BackColor
-            If c.IsEmpty Then MyBase.ResetBackColor() Else MyBase.BackColor = c
+            If c.IsEmpty OrElse c.A < 255 Then MyBase.ResetBackColor() Else MyBase.BackColor = c
         End Sub
 
         Friend Overridable Sub PropertiesChanged() Implements IPropertiesOwner.PropertiesChanged
@@ -810,10 +816,6 @@ Namespace DevExpress.XtraEditors
     ' A text editor for numbers: EditValue is a Decimal.
     Public Class CalcEdit
         Inherits TextEdit
-
-        Public Sub New()
-            TextAlign = HorizontalAlignment.Right
-        End Sub
 
         Friend Overrides Function CreateProperties() As RepositoryItemTextEdit
             Return New RepositoryItemCalcEdit
@@ -875,10 +877,6 @@ Namespace DevExpress.XtraEditors
 
     Public Class SpinEdit
         Inherits TextEdit
-
-        Public Sub New()
-            TextAlign = HorizontalAlignment.Right
-        End Sub
 
         Friend Overrides Function CreateProperties() As RepositoryItemTextEdit
             Return New RepositoryItemSpinEdit
@@ -1157,10 +1155,6 @@ Namespace DevExpress.XtraEditors
     Public Class ColorEdit
         Inherits TextEdit
 
-        Public Sub New()
-            [ReadOnly] = True
-        End Sub
-
         Friend Overrides Function CreateProperties() As RepositoryItemTextEdit
             Return New RepositoryItemColorEdit
         End Function
@@ -1193,10 +1187,6 @@ Namespace DevExpress.XtraEditors
             End Using
         End Sub
 
-        Friend Overrides Sub PropertiesChanged()
-            MyBase.PropertiesChanged()
-            [ReadOnly] = True
-        End Sub
     End Class
 
     ' ---------------------------------------------------------------- drop-down editors
@@ -1259,7 +1249,7 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub OnGotFocus(e As EventArgs)
             Dim f = _properties.AppearanceFocused
-            If f.Options.UseBackColor AndAlso Not f.BackColor.IsEmpty Then MyBase.BackColor = f.BackColor
+            If f.Options.UseBackColor AndAlso Not f.BackColor.IsEmpty AndAlso f.BackColor.A = 255 Then MyBase.BackColor = f.BackColor
             MyBase.OnGotFocus(e)
         End Sub
 
@@ -1268,9 +1258,10 @@ Namespace DevExpress.XtraEditors
             MyBase.OnLostFocus(e)
         End Sub
 
+        ' A combo box cannot be see-through: a transparent colour leaves it its own.
         Private Sub ApplyBackColor()
             Dim c = _properties.Appearance.BackColor
-            If c.IsEmpty Then MyBase.ResetBackColor() Else MyBase.BackColor = c
+            If c.IsEmpty OrElse c.A < 255 Then MyBase.ResetBackColor() Else MyBase.BackColor = c
         End Sub
 
         Friend Overridable Sub PropertiesChanged() Implements IPropertiesOwner.PropertiesChanged
