@@ -40,7 +40,7 @@ Public Class ArtikliBarKodoviForm
     Private Sub btnBrisi_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnBrisi.Click
         Dim dr As DataRow = gvBarKodovi.GetFocusedDataRow()
         If dr Is Nothing Then Exit Sub
-        ShowYesNo(LR(176, -1), NullToPrazno(dr("ART_BARKOD")))
+        ShowYesNo(LR(2362, -1) & " " & NullToPrazno(dr("ART_BARKOD")), "", LR(21, -1), False)
         If gYesNo <> 1 Then Exit Sub
         If dr.RowState <> DataRowState.Added Then
             Dim bk As New classArtikalBarkodovi(SifraArtikla)

@@ -70,7 +70,7 @@ Public Class BarCodeManager
         Dim dr As DataRow = gvBarKodovi.GetFocusedDataRow()
         If dr Is Nothing Then Exit Sub
         Dim sifra As String = NullToPrazno(dr("ART_SIFRA"))
-        ShowYesNo(LR(176, -1), sifra, "", True)
+        ShowYesNo(LR(2362, -1) & " " & sifra, "", LR(21, -1), True)
         If gYesNo <> 1 Then Exit Sub
         classArtikalBarkodovi.BrisiSveBarkodoveArtikla(sifra)
         For Each r As DataRow In CType(gcBarKodovi.DataSource, DataTable).Select("ART_SIFRA='" & sifra.Replace("'", "''") & "'")

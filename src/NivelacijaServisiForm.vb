@@ -20,9 +20,9 @@ Public Class NivelacijaServisiForm
         lueObrJed.Properties.ValueMember = "VM"
         cboVrsta.Properties.Items.Clear()
         ' Periodicna inventura nema "samo zaglavlje" (Vrsta 1 ili 2), pa stavke pocinju od 1.
-        If MyPosiljalac <> "InventuraPeriodicna" Then cboVrsta.Properties.Items.Add(LR(1026, -1))
-        cboVrsta.Properties.Items.Add(LR(997, -1))
-        cboVrsta.Properties.Items.Add(LR(929, -1))
+        If MyPosiljalac <> "InventuraPeriodicna" Then cboVrsta.Properties.Items.Add("Samo zaglavlje")
+        cboVrsta.Properties.Items.Add("Sve sifre")
+        cboVrsta.Properties.Items.Add("Upisane sifre")
         cboVrsta.SelectedIndex = 0
         Dim jeInventura As Boolean = (MyPosiljalac = "Inventura")
         chkSamoStanje.Visible = jeInventura

@@ -28,12 +28,13 @@ Public Class RMPovratNalogaForm
     End Sub
 
     Private Sub Resursi()
+        ' Naziv vrste skladista kao u naslovu RMTopArtikliReport.
         If myVS = VrsteSkladista.VeleprodajnoSkladiste Then
-            Text = LR(1594, -1)
+            Text = "Povrat naloga - " & LR(73)
         ElseIf myVS = VrsteSkladista.MaloprodajnoSkladiste Then
-            Text = LR(1595, -1)
+            Text = "Povrat naloga - " & LR(86)
         Else
-            Text = LR(1596, -1)
+            Text = "Povrat naloga - " & LR(88)
         End If
         btnIzlaz.Text = LR(15, 0)
     End Sub

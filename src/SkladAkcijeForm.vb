@@ -119,7 +119,7 @@ Public Class SkladAkcijeForm
             dr.Delete()
             Exit Sub
         End If
-        ShowYesNo(LR(176, -1), NullToPrazno(dr(0)))
+        ShowYesNo(LR(2362, -1) & " " & NullToPrazno(dr(0)), "", LR(21, -1), False)
         If gYesNo <> 1 Then Exit Sub
         Try
             Dim ws As CloudArtikli.CloudArtikliClient = Klijent()

@@ -8,8 +8,8 @@ Public Class StatistikaRMForm
     Private Sub StatistikaRMForm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Resursi()
         cboKnjizeno.Properties.Items.Clear()
-        cboKnjizeno.Properties.Items.Add(LR(1037, -1))
-        cboKnjizeno.Properties.Items.Add(LR(1036, -1))
+        cboKnjizeno.Properties.Items.Add("Neknjizeni")
+        cboKnjizeno.Properties.Items.Add("Knjizeni")
         cboKnjizeno.Properties.Items.Add(LR(997, -1))
         cboKnjizeno.SelectedIndex = 1
         gvStatistika.OptionsView.ShowGroupPanel = True
