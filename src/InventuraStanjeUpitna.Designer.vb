@@ -55,7 +55,7 @@ Partial Class InventuraStanjeUpitna
         '
         'gcInventure
         '
-        Me.gcInventure.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.gcInventure.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.gcInventure.Location = New System.Drawing.Point(12, 44)
         Me.gcInventure.MainView = Me.gvInventure
         Me.gcInventure.Name = "gcInventure"

@@ -128,7 +128,7 @@ Partial Class PrometFakturaUpitnaForm
         '
         'gcSkladista
         '
-        Me.gcSkladista.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.gcSkladista.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.gcSkladista.Location = New System.Drawing.Point(12, 68)
         Me.gcSkladista.MainView = Me.gvSkladista
         Me.gcSkladista.Name = "gcSkladista"
@@ -148,7 +148,7 @@ Partial Class PrometFakturaUpitnaForm
         '
         'gcNalozi
         '
-        Me.gcNalozi.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.gcNalozi.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.gcNalozi.Location = New System.Drawing.Point(240, 68)
         Me.gcNalozi.MainView = Me.gvNalozi
         Me.gcNalozi.Name = "gcNalozi"

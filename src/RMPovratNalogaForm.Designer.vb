@@ -100,7 +100,7 @@ Partial Class RMPovratNalogaForm
         '
         'gcVN
         '
-        Me.gcVN.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.gcVN.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.gcVN.Location = New System.Drawing.Point(12, 44)
         Me.gcVN.MainView = Me.gvVN
         Me.gcVN.Name = "gcVN"
@@ -118,7 +118,7 @@ Partial Class RMPovratNalogaForm
         '
         'gcNalozi
         '
-        Me.gcNalozi.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.gcNalozi.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.gcNalozi.Location = New System.Drawing.Point(220, 44)
         Me.gcNalozi.MainView = Me.gvNalozi
         Me.gcNalozi.Name = "gcNalozi"

@@ -98,7 +98,7 @@ Partial Class RMUpitnaTopArtikli
         '
         'gcSkladista
         '
-        Me.gcSkladista.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.gcSkladista.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.gcSkladista.Location = New System.Drawing.Point(12, 44)
         Me.gcSkladista.MainView = Me.gvSkladista
         Me.gcSkladista.Name = "gcSkladista"

@@ -133,7 +133,7 @@ Partial Class RMUpitnaUgovoriZENDELOR
         '
         'gcUgovori
         '
-        Me.gcUgovori.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.gcUgovori.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.gcUgovori.Location = New System.Drawing.Point(12, 64)
         Me.gcUgovori.MainView = Me.gvUgovori
         Me.gcUgovori.Name = "gcUgovori"
@@ -153,7 +153,7 @@ Partial Class RMUpitnaUgovoriZENDELOR
         '
         'gcSkladista
         '
-        Me.gcSkladista.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.gcSkladista.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.gcSkladista.Location = New System.Drawing.Point(260, 64)
         Me.gcSkladista.MainView = Me.gvSkladista
         Me.gcSkladista.Name = "gcSkladista"
