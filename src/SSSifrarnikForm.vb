@@ -30,8 +30,8 @@ Public Class SSSifrarnikForm
         btnIzlaz.Text = LR(15, 0)
         GVUredi.OptionsBehavior.Editable = True
         btnIzaberi.Visible = JeBirac()
-        PopulateGrid()
         If JeBirac() Then txtTrazi.Text = OcistiPrenos(PosiljalacVrijednost)
+        PopulateGrid()
     End Sub
 
     Friend Sub PopulateGrid()

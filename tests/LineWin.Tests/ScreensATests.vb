@@ -1,0 +1,544 @@
+Imports System.IO
+Imports LineWin
+
+' The screens of issue 14 (general ledger, payroll, code lists, start-up), each through its own code: it loads
+' what the stand-in cloud server (stubs/CloudServer, started in the test on the program's default address
+' 127.0.0.1:8733) answers for data the test seeded, or hands a pick back to its caller.
+Public Class ScreensATests
+    Implements IDisposable
+
+    Private ReadOnly folder As String = Path.Combine(Path.GetTempPath(), "ScreensA_" & Guid.NewGuid().ToString("N"))
+    Private server As CloudServer.Server
+    Private Const Firma As String = "7d0c4e1a92b34f6a8e5b1c2d3f4a5b6c"
+
+    Public Sub New()
+        Directory.CreateDirectory(folder)
+        gFirmaGUID = Firma
+        gAutoLoginKorisnik = "admin"
+        gOnlineOffLine = 1
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If server IsNot Nothing Then server.Stop()
+        Directory.Delete(folder, True)
+    End Sub
+
+    ''' <summary>Seeds what the operation's family answers: the server keeps data per family (the name without its verb).</summary>
+    Private Sub Seed(ByVal operacija As String, ByVal dt As DataTable)
+        Dim porodica As String = Nothing
+        CloudServer.Store.Razlozi(operacija, porodica)
+        Dim ds As New DataSet(porodica)
+        ds.Tables.Add(dt)
+        ds.WriteXml(Path.Combine(folder, porodica & ".xml"), XmlWriteMode.WriteSchema)
+    End Sub
+
+    Private Sub Start()
+        server = New CloudServer.Server(8733, folder, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+    End Sub
+
+    Private Shared Function Tabela(ByVal ime As String, ByVal kolone As String, ParamArray redovi As Object()()) As DataTable
+        Dim dt As New DataTable(ime)
+        For Each k In kolone.Split(","c)
+            dt.Columns.Add(k)
+        Next
+        For Each r In redovi
+            dt.Rows.Add(r)
+        Next
+        Return dt
+    End Function
+
+    Private Shared Function Redovi(ByVal izvor As Object) As Integer
+        If TypeOf izvor Is DataView Then Return CType(izvor, DataView).Count
+        Return CType(izvor, DataTable).Rows.Count
+    End Function
+
+    ' --- start-up ---
+
+    <Fact>
+    Public Sub IzborFirmiFormSetsTheCompanyPickedFromTheSignInService()
+        Start()
+        gFirmaGUID = ""
+        Using f As New IzborFirmiForm
+            f.UcitajFirme()
+            Assert.True(f.IzaberiFirmu())
+        End Using
+        Assert.Equal(Firma, gFirmaGUID)
+        Assert.Equal("Demo d.o.o.", gNaslovMainForme)
+    End Sub
+
+    <Fact>
+    Public Sub ConnectFormMovesItsBarOneStepForEachCodeList()
+        Using f As New ConnectForm(10)
+            f.lblSifrarnici.Text = "Drzave..."
+            f.lblSifrarnici.Text = "Kantoni..."
+            Assert.Equal(20, CInt(f.ProgressBarControl1.EditValue))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ToDoFormListsTheTasksOfTheService()
+        Seed("ToDo_List", Tabela("ToDo", "ID,Opis", {"1", "Zakljuciti mjesec"}, {"2", "Poslati IOS"}))
+        Start()
+        Using f As New ToDoForm
+            f.PopulateList()
+            Assert.Equal(2, f.GView.RowCount)
+            Assert.Equal("Poslati IOS", f.GView.GetRowCellValue(1, "Opis"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UcToDoShowsTheDashboardTasks()
+        Seed("Dashboard_ToDoList", Tabela("ToDo", "ID,Opis", {"3", "Kursna lista"}))
+        Start()
+        Using uc As New ucToDo(Nothing)
+            uc.PopulateToDo()
+            Assert.Equal(1, uc.GView.RowCount)
+        End Using
+    End Sub
+
+    ' --- pickers and code lists (cached lists) ---
+
+    <Fact>
+    Public Sub KontniPlanFormHandsTheAccountItFilteredBackToItsCaller()
+        classKonta.cacheKonta = Tabela("Konta", "K_KONTO,K_OPISKONTA,K_OPISKONTA2,K_TIPKONTA,K_Aktivno,K_PLUKase",
+                                       {"2110", "Kupci u zemlji", "Customers", "152", "True", "1"}, {"4320", "Dobavljaci", "Suppliers", "153", "True", "2"})
+        Dim dobio As String = Nothing
+        Using f As New KontniPlanForm
+            f.VrstaPoziva = VrstaPozivaEnum.Sifra
+            f.PosiljalacVrijednost = "43"
+            f.SetKontaCallBack = Sub(k, n, n2, t) dobio = k & "|" & n
+            f.Show()
+            f.GView.FocusedRowHandle = 0
+            f.Prenesi()
+            f.Close()
+        End Using
+        Assert.Equal("4320|Dobavljaci", dobio)
+    End Sub
+
+    <Fact>
+    Public Sub KursnaListaFormHandsTheRateBackForTheSideItWasOpenedFor()
+        Dim dt As New DataTable("KursnaLista")
+        dt.Columns.Add("KL_ID", GetType(Integer)) : dt.Columns.Add("KL_VALUTA") : dt.Columns.Add("KL_DATUMOD", GetType(Date)) : dt.Columns.Add("KL_KURS", GetType(Decimal))
+        dt.Rows.Add(1, "EUR", New Date(2026, 1, 1), 1.95583D)
+        classKursnaLista.cacheKursnaLista = dt
+        Dim dobio As String = Nothing
+        Using f As New KursnaListaForm
+            f.myPosiljalac = "DUG"
+            f.SetKursCallBack = Sub(s, prazno, kurs) dobio = s & "|" & kurs.ToString(Globalization.CultureInfo.InvariantCulture)
+            f.Show()
+            f.GView.FocusedRowHandle = 0
+            f.Prenesi()
+            f.Close()
+        End Using
+        Assert.Equal("DUG|1.95583", dobio)
+    End Sub
+
+    <Fact>
+    Public Sub SSSifrarnikFormHandsTheAssetBackByCode()
+        classSSSifrarnik.cacheStalna = Tabela("Stalna", "SS_SIFRA,SS_NAZIV", {"S1", "Stroj"}, {"S2", "Vozilo"})
+        Dim dobio As String = Nothing
+        Using f As New SSSifrarnikForm
+            f.Posiljalac = "Sifra"
+            f.PosiljalacVrijednost = "S2"
+            f.SetSSSifrarnikCallBack = Sub(s, n) dobio = s & "|" & n
+            f.Show()
+            f.GVLista.FocusedRowHandle = 0
+            f.Prenesi()
+            f.Close()
+        End Using
+        Assert.Equal("S2|Vozilo", dobio)
+    End Sub
+
+    <Fact>
+    Public Sub TroskoviFormHandsTheCostBackToItsCaller()
+        classTroskovi.cacheTroskovi = Tabela("tblTroskovi", "TRO_ID,TRO_NAZIV,TRO_AKTIVNO", {"7", "Carina", "True"}, {"8", "Prevoz", "True"})
+        Dim dobio As String = Nothing
+        Using f As New TroskoviForm
+            f.VrstaPoziva = VrstaPozivaEnum.Naziv
+            f.PosiljalacVrijednost = "-Prev"
+            f.SetGenericCallBack = Sub(a, b, c, d) dobio = a & "|" & b
+            f.Show()
+            f.GVLista.FocusedRowHandle = 0
+            f.Prenesi()
+            f.Close()
+        End Using
+        Assert.Equal("8|Prevoz", dobio)
+    End Sub
+
+    <Fact>
+    Public Sub TarifeFormListsTheCachedTariffs()
+        classTarife.cacheTarife = Tabela("Tarife", "TAR_BROJ,TAR_NAZIV,TAR_POSTO", {"01", "PDV 17%", "17"}, {"02", "Oslobodjeno", "0"})
+        Using f As New TarifeForm
+            f.Show()
+            Assert.Equal(2, f.GVLista.RowCount)
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub VrsteNalogaFormListsTheCachedOrderTypes()
+        classVrsteNaloga.cacheVrsteNaloga = Tabela("VrsteNaloga", "VN,VN_NAZIV,VN_Aktivno", {"10", "Izvodi", "True"}, {"20", "Ulazne fakture", "True"}, {"30", "Izlazne fakture", "True"})
+        Using f As New VrsteNalogaForm
+            f.Show()
+            Assert.Equal(3, f.GVLista.RowCount)
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub VrstaIzvedbeFormLoadsTheServiceList()
+        Seed("VrstaIzvedbe_PopulateGrid", Tabela("VrstaIzvedbe", "ID,Naziv", {"1", "Rohbau"}, {"2", "Kljuc u ruke"}))
+        Start()
+        Using f As New VrstaIzvedbeForm
+            f.PopulateGrid()
+            Assert.Equal(2, f.GVLista.RowCount)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub VrstaDjelatnostiFormLoadsTheServiceList()
+        Seed("VrstaDjelatnosti_PopulateGrid", Tabela("VrstaDjelatnosti", "ID,Naziv", {"1", "Trgovina"}))
+        Start()
+        Using f As New VrstaDjelatnostiForm
+            f.PopulateGrid()
+            Assert.Equal(1, f.GVLista.RowCount)
+        End Using
+    End Sub
+
+    ' --- general ledger ---
+
+    <Fact>
+    Public Sub GKUpitnaSaldoKontaOpensTheGroupCardReportForCustomers()
+        Start()
+        Using f As New GKUpitnaSaldoKonta
+            f.myPosiljalac = "1"
+            f.deOdDatum.EditValue = New Date(2026, 1, 1)
+            f.deDoDatum.EditValue = New Date(2026, 6, 30)
+            Assert.Equal("SaldoKontiKupaca", f.NazivIzvjestaja())
+            Assert.IsType(Of KarticaReportGrupe)(f.NapraviIzvjestaj())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GKKarticeRazneFormOpensTheAccountCardsReport()
+        Start()
+        Using f As New GKKarticeRazneForm
+            f.txtKonta.Text = "2110"
+            f.deOdDatum.EditValue = New Date(2026, 1, 1)
+            f.deDoDatum.EditValue = New Date(2026, 6, 30)
+            Assert.IsType(Of KarticaReportGrupe)(f.NapraviIzvjestaj())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GKBrzaKarticaFormOpensTheCardOfTheGivenSupplier()
+        Start()
+        Using f As New GKBrzaKarticaForm
+            f.myPosiljalac = "2"
+            f.txtPartneri.Text = "P-1"
+            f.deDoDatum.EditValue = New Date(2026, 6, 30)
+            Assert.Equal("Dobavljaci", f.NazivIzvjestaja())
+            Assert.IsType(Of KarticaReport)(f.NapraviIzvjestaj())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GKUpitnaObrJedOpensTheUnitReport()
+        Start()
+        Using f As New GKUpitnaObrJed
+            f.myPosiljalac = "0"
+            f.deOdDatum.EditValue = New Date(2026, 1, 1)
+            f.deDoDatum.EditValue = New Date(2026, 6, 30)
+            Assert.IsType(Of GKObrJedReport)(f.NapraviIzvjestaj())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GKBrutoBilansFormOpensTheCustomerBalanceForSender101()
+        Start()
+        Using f As New GKBrutoBilansForm
+            f.myPosiljalac = 101
+            f.myPodVrsta = 101
+            f.deOdDatum.EditValue = New Date(2026, 1, 1)
+            f.deDoDatum.EditValue = New Date(2026, 6, 30)
+            Assert.IsType(Of GKBilansKupaca)(f.NapraviIzvjestaj())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GKUpitnaPartnerKontoLoadsThePartnerAccountTurnover()
+        Seed("KontaPartneriIzvjestajByte", Tabela("PartnerKonto", "PARTNER,KONTO,DUGUJE", {"P-1", "2110", "100"}, {"P-1", "2120", "50"}))
+        Start()
+        Using f As New GKUpitnaPartnerKonto
+            f.deOdDatum.EditValue = New Date(2026, 1, 1)
+            f.deDoDatum.EditValue = New Date(2026, 6, 30)
+            f.PopulateGrid()
+            Assert.Equal(2, f.GVPregled.RowCount)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GKZatvaranjeIzvFormQuotesTheListedPartnersForTheReport()
+        Seed("GK_Rucno_Partneri", Tabela("ListaPartnera", "P_SIFRA,P_NAZIV", {"P-1", "Alfa"}, {"P-2", "Beta"}))
+        Start()
+        Using f As New GKZatvaranjeIzvForm
+            f.myPosiljalac = 1
+            f.Show()
+            Assert.Equal("'P-1','P-2'", f.NizPartnera())
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GKZatvaranjeManualShowsTheInvoicesOfTheFocusedPartner()
+        Seed("GK_Rucno_Partneri", Tabela("ListaPartnera", "P_SIFRA,P_NAZIV", {"P-1", "Alfa"}))
+        Seed("GK_Rucno_Racuni", Tabela("Racuni", "ID,PARTNER,RACUN,IZNOS", {"11", "P-1", "R-1", "100"}, {"12", "P-1", "R-2", "40"}))
+        Start()
+        Using f As New GKZatvaranjeManual
+            f.myPosiljalac = 1
+            f.Show()
+            Assert.Equal(1, f.GVPartneri.RowCount)
+            Assert.Equal(2, f.GVRacuni.RowCount)
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GKCesijaFormListsAndSavesCessions()
+        Seed("Cesije_Grid", Tabela("Cesije", "ID,Cesus,Cedent,Cesionar,Iznos", {"1", "P-1", "P-2", "P-3", "100"}))
+        Start()
+        Using f As New GKCesijaForm
+            f.PopulateGrid()
+            Assert.Equal(1, f.GVLista.RowCount)
+            f.txtCesus.Text = "P-4" : f.txtCedent.Text = "P-5" : f.txtCesionar.Text = "P-6"
+            f.deDatum.EditValue = New Date(2026, 3, 1)
+            Assert.True(f.Snimi() > 0)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GKKompenzacijeFormListsTheYearsCompensations()
+        Seed("Kompenzacije_Grid", Tabela("Kompenzacije", "ID,Partner,Iznos", {"1", "P-1", "10"}, {"2", "P-2", "20"}))
+        Start()
+        Using f As New GKKompenzacijeForm
+            f.seGodina.EditValue = 2026
+            f.PopulateGrid()
+            Assert.Equal(2, f.GVLista.RowCount)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GKPovratNalogaFormListsOrdersAndReturnsTheFocusedOne()
+        Seed("PopulateGridPovratNaloga", Tabela("Nalozi", "VN,NALOG,DATNALOG", {"10", "5", "2026-02-01"}))
+        Start()
+        Using f As New GKPovratNalogaForm
+            f.myPosiljalac = 1
+            f.PopulateGrid()
+            Assert.Equal(1, f.GVNalozi.RowCount)
+            f.GVNalozi.FocusedRowHandle = 0
+            Assert.True(f.VratiNalog())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GKStatistikaFormLoadsTheLedgerStatistics()
+        Seed("GlavnaKnjiga_Statistika", Tabela("Statistika", "MJESEC,BROJ", {"1", "120"}, {"2", "98"}, {"3", "143"}))
+        Start()
+        Using f As New GKStatistikaForm
+            f.deOdDatum.EditValue = New Date(2026, 1, 1)
+            f.deDoDatum.EditValue = New Date(2026, 3, 31)
+            f.PopulateGrid()
+            Assert.Equal(3, f.GVStatistika.RowCount)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GKKreatorIzvjestajaFormListsTheReportDefinitions()
+        Seed("KI_Grid", Tabela("Izvjestaji", "Naziv", {"Troskovi"}, {"Prihodi"}))
+        Start()
+        Using f As New GKKreatorIzvjestajaForm
+            f.PopulateGrid()
+            Assert.Equal(2, f.GVIzvjestaji.RowCount)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GKIzvjestajReportPrintsAndExportsTheRowsOfTheDefinition()
+        Seed("KI_Print", Tabela("Izvjestaj", "KONTO,IZNOS", {"6000", "10"}, {"7000", "20"}))
+        Start()
+        Dim izvoz As New DataTable
+        Using r As New GKIzvjestajReport("Troskovi", New Date(2026, 1, 1), New Date(2026, 6, 30), 0, False, izvoz, False)
+            Assert.Equal(2, Redovi(r.DataSource))
+        End Using
+        Assert.Equal(2, izvoz.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub GKNaloziReportPrintsTheOrdersOfTheService()
+        Seed("GK_SS_NaloziReport_Byte", Tabela("Nalozi", "VN,NALOG,KONTO,DUGUJE", {"10", "5", "2110", "100"}, {"10", "5", "6000", "0"}))
+        Start()
+        Using r As New GKNaloziReport("'10-5-2026'", 1)
+            Assert.Equal(2, Redovi(r.DataSource))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub KnjizenjeGKFormPostsTheAssetOrderAndReportsItBack()
+        Start()
+        Using f As New KnjizenjeGKForm
+            f.myPosiljalac = 5
+            f.nizKnjizi = {"SS", "3", "01.02.2026"}
+            Assert.True(f.Knjizi())
+            Dim dt As DataTable = f.Proknjizeno()
+            Assert.Equal("SS", dt.Rows(0)("FIELD1"))
+            Assert.Equal("3", dt.Rows(0)("FIELD2"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MojaFirmaGodineLoadsTheLedgerYears()
+        Seed("GKGodineZbogZakljucavanja", Tabela("Godine", "Godina,Zakljucana", {"2025", "True"}, {"2026", "False"}))
+        Start()
+        Using f As New MojaFirmaGodine
+            f.PopulateGrid()
+            Assert.Equal(2, f.GVGodine.RowCount)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PridruziPartnereObrJedFormSendsTheSelectedPartners()
+        classPartneri.cachePartneri = Tabela("Partneri", "P_SIFRA,P_NAZIV,P_AKTIVNO", {"P-1", "Alfa", "1"}, {"P-2", "Beta", "1"})
+        Start()
+        Using f As New PridruziPartnereObrJedForm
+            f.myObrJed = "OJ-1"
+            f.Show()
+            f.GVPartneri.SelectRow(1)
+            Assert.Equal("P-2", f.IzabraniPartneri().Tables(0).Rows(0)("P_SIFRA"))
+            Assert.True(f.Pridruzi())
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AboutFormShowsTheSignedInCompany()
+        gNaslovMainForme = "Demo d.o.o."
+        Using f As New AboutForm
+            f.Show()
+            Assert.Equal("Demo d.o.o.", f.lblFirma.Text)
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UcKontaMjeseciShowsTheMonthlyAccountBalances()
+        Seed("Dashboard_KontaMjeseci", Tabela("Konta", "KONTO,MJESEC,SALDO", {"2000", "1", "5"}, {"2000", "2", "7"}))
+        Start()
+        Using uc As New ucKontaMjeseci(1)
+            uc.txtKonta.Text = "2000"
+            uc.seMjeseci.EditValue = 2
+            uc.PopulateKonta()
+            Assert.Equal(2, uc.GView.RowCount)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EKIFReportGroupsByTheDocumentType()
+        Dim dt = Tabela("KIF", "TD,BROJ,IZNOS", {"01", "1", "10"}, {"02", "2", "20"}, {"01", "3", "30"})
+        Using r As New eKIFReport(dt, 3)
+            Assert.Equal(3, Redovi(r.DataSource))
+            Assert.Contains(r.Bands.Cast(Of DevExpress.XtraReports.UI.Band)(), Function(b) TypeOf b Is DevExpress.XtraReports.UI.GroupHeaderBand)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EKUFReportPrintsWithoutSubtotals()
+        Dim dt = Tabela("KUF", "VN,BROJ,IZNOS", {"20", "1", "10"})
+        Using r As New eKUFReport(dt, 1)
+            Assert.Equal(1, Redovi(r.DataSource))
+            Assert.DoesNotContain(r.Bands.Cast(Of DevExpress.XtraReports.UI.Band)(), Function(b) TypeOf b Is DevExpress.XtraReports.UI.GroupHeaderBand)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BudzetObrazacAReportPrintsTheFormOfThePeriod()
+        Seed("Budzet_Report_ObrazacA", Tabela("ObrazacA", "RBR,OPIS,IZNOS", {"1", "Oprema", "100"}))
+        Start()
+        Using r As New BudzetObrazacAReport("A", New Date(2026, 1, 1), New Date(2026, 12, 31))
+            Assert.Equal(1, Redovi(r.DataSource))
+        End Using
+    End Sub
+
+    ' --- payment orders and payroll ---
+
+    <Fact>
+    Public Sub ALVirmaniReportPrintsEachSelectedPaymentOrder()
+        Seed("Virmani_Print", Tabela("Virmani", "VI_VIRMANID,PRIMALAC,IZNOS", {"12", "Alfa", "10"}, {"15", "Beta", "20"}))
+        Start()
+        Using r As New ALVirmaniReport("12,15")
+            Assert.Equal(2, Redovi(r.DataSource))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PLEvidencijaReportPrintsTheTimeSheet()
+        Seed("TimeSheet", Tabela("TimeSheet", "RADNIK,SATI", {"R-1", "168"}))
+        Start()
+        Using r As New PLEvidencijaReport(3, 2026, 1, "09:00-17:30")
+            Assert.Equal(1, Redovi(r.DataSource))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PLEvidencijaNovaReportPrintsTheNewTimeSheet()
+        Seed("TimeSheet_Novi", Tabela("TimeSheet", "RADNIK,SATI", {"R-1", "160"}, {"R-2", "152"}))
+        Start()
+        Using r As New PLEvidencijaNovaReport(3, 2026, 1, "08:00-16:00", 0)
+            Assert.Equal(2, Redovi(r.DataSource))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PLEvidencijaRekapitulacijaReportPrintsTheSummary()
+        Seed("TimeSheet_Rekap", Tabela("Rekap", "VRSTA,SATI", {"Redovni", "320"}))
+        Start()
+        Using r As New PLEvidencijaRekapitulacijaReport(2026, 3, 1, "Mart", True)
+            Assert.Equal(1, Redovi(r.DataSource))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PlateUgovoriStatistikaFormLoadsTheContractStatistics()
+        Seed("Statistika_UgovoriOD", Tabela("Ugovori", "RADNIK,IZNOS", {"R-1", "500"}, {"R-2", "700"}))
+        Start()
+        Using f As New PlateUgovoriStatistikaForm
+            f.PopulateGrid()
+            Assert.Equal(2, f.GVStatistika.RowCount)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PlateupitnaGodFormLoadsTheYearlyContractsView()
+        Seed("UgovoriOD_GodisnjiFBH_Novi", Tabela("Godisnji", "RADNIK,IZNOS", {"R-1", "1200"}))
+        Start()
+        Using f As New PlateupitnaGodForm
+            f.myPosiljalac = 1
+            f.PopulateGrid()
+            Assert.Equal(1, f.GVPregled.RowCount)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PlateUpitnaExportiGivesBackTheExportOfTheService()
+        Seed("Elektronski_EPP", Tabela("EPP", "RADNIK,IZNOS", {"R-1", "900"}))
+        Start()
+        Using f As New PlateUpitnaExporti
+            f.seMjesec.EditValue = 3
+            f.seGodina.EditValue = 2026
+            f.deDatum.EditValue = New Date(2026, 4, 10)
+            Dim bajti As Byte() = f.Izvoz(0)
+            Assert.Equal(1, GKNaloziReport.ProcitajDS(bajti).Tables(0).Rows.Count)
+        End Using
+    End Sub
+
+End Class
