@@ -5,17 +5,14 @@ Imports DevExpress.Utils
 Namespace DevExpress.XtraBars.Ribbon
 
     Public Enum RibbonPageGroupState
-        [Auto]
         [Expanded]
     End Enum
 
     Public Enum RibbonQuickAccessToolbarLocation
-        [Default]
         [Hidden]
     End Enum
 
     Public Enum ShowPageHeadersMode
-        [Default]
         [Show]
     End Enum
 
@@ -203,6 +200,8 @@ Namespace DevExpress.XtraBars.Ribbon
                 ti.Alignment = ToolStripItemAlignment.Right
                 MyBase.Items.Add(ti)
             Next
+            ' One line of menus, not the height the designer gave the ribbon.
+            Height = TextRenderer.MeasureText("Ag", Font).Height + 10
         End Sub
     End Class
 
