@@ -67,10 +67,15 @@ Public Class CaptureForm
         Slika = SnimiEkran()
     End Sub
 
-    Private Sub btnPrenesi_Click(sender As Object, e As EventArgs) Handles btnPrenesi.Click
-        If Slika Is Nothing Then Exit Sub
-        If _SetCaptureCallBack IsNot Nothing Then _SetCaptureCallBack.Invoke(Slika)
+    ''' <summary>Hands the picture to the caller.</summary>
+    Friend Sub Prenesi()
+        If Slika Is Nothing OrElse _SetCaptureCallBack Is Nothing Then Exit Sub
+        _SetCaptureCallBack.Invoke(Slika)
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
+    End Sub
+
+    Private Sub btnPrenesi_Click(sender As Object, e As EventArgs) Handles btnPrenesi.Click
+        Prenesi()
         Me.Close()
     End Sub
 

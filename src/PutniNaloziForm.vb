@@ -94,14 +94,14 @@ Public Class PutniNaloziForm
         red("PN_AKONTACIJA") = txtPN_AKONTACIJA.Text
         red("PN_TROSKOVI") = txtPN_TROSKOVI.Text
 
+        ' A new row goes into the table first: the service gets a copy of the row, and a row
+        ' that belongs to no table has nothing to copy.
+        If isNew Then dt.Rows.Add(red)
         If classPutniNalozi.Snimi(isNew, red) <> "" Then
-            If Not isNew Then red.RejectChanges()
+            If isNew Then dt.Rows.Remove(red) Else red.RejectChanges()
             Return False
         End If
-        If isNew Then
-            dt.Rows.Add(red)
-            GView.FocusedRowHandle = GView.LocateByValue(0, colPN_BROJ, txtPN_BROJ.Text)
-        End If
+        If isNew Then GView.FocusedRowHandle = GView.LocateByValue(0, colPN_BROJ, txtPN_BROJ.Text)
         red.AcceptChanges()
         isNew = False
         ButtonsEnabled()

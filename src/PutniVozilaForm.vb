@@ -88,14 +88,14 @@ Public Class PutniVozilaForm
         red("PV_SJEDISTA") = txtPV_SJEDISTA.Text
         red("PV_REGISTRACIJA") = txtPV_REGISTRACIJA.Text
 
+        ' A new row goes into the table first: the service gets a copy of the row, and a row
+        ' that belongs to no table has nothing to copy.
+        If isNew Then dt.Rows.Add(red)
         If classPutniVozila.Snimi(isNew, red) <> "" Then
-            If Not isNew Then red.RejectChanges()
+            If isNew Then dt.Rows.Remove(red) Else red.RejectChanges()
             Return False
         End If
-        If isNew Then
-            dt.Rows.Add(red)
-            GView.FocusedRowHandle = GView.LocateByValue(0, colPV_BROJ, txtPV_BROJ.Text)
-        End If
+        If isNew Then GView.FocusedRowHandle = GView.LocateByValue(0, colPV_BROJ, txtPV_BROJ.Text)
         red.AcceptChanges()
         isNew = False
         ButtonsEnabled()

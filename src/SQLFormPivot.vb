@@ -28,7 +28,7 @@ Public Class SQLFormPivot
         Return {txt1, txt2, txt3, txt4, txt5, txt6}
     End Function
 
-    Private Sub PopulateCBOProcedure()
+    Friend Sub PopulateCBOProcedure()
         Dim x As New CloudCommon.CloudCommonClient
         x.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
         x.ClientCredentials.UserName.Password = gAutoLoginPassword

@@ -16,7 +16,7 @@ Public Class ucTopDobavljaci
         Osvjezi()
     End Sub
 
-    Private Sub Osvjezi()
+    Friend Sub Osvjezi()
 
         wSVC = New CloudDashboard.CloudDashboardClient
         wSVC.ClientCredentials.UserName.UserName = gAutoLoginKorisnik

@@ -1,0 +1,341 @@
+Imports System.IO
+Imports LineWin
+
+' The screens of issue 15, part D (document manager, travel orders, vehicle service, CRM, tools, reports), each
+' through its own code against the stand-in cloud server (stubs/CloudServer) on the address of app.config
+' (127.0.0.1:8733). What a read gives back is seeded as DataSet XML per operation family; saves go through the
+' screen and are read back through it.
+Public Class ScreensDServer
+    Implements IDisposable
+
+    Public Const Firma As String = "7d0c4e1a92b34f6a8e5b1c2d3f4a5b6c"
+    Private ReadOnly server As CloudServer.Server
+    Private ReadOnly seed As String
+
+    Public Sub New()
+        seed = Path.Combine(Path.GetTempPath(), "scrD-" & Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(seed)
+        Sjeme("ListByIndexTableByFolder", T("Dokumenti", {"ID", "Naziv", "Ekstenzija", "Opis", "Velicina"}, {1, "sken1", ".pdf", "Sken", 2048}))
+        Sjeme("ListByIndexTable", T("Dokumenti", {"ID", "Naziv", "Ekstenzija", "Opis", "Velicina"}, {7, "ugovor", ".pdf", "Ugovor", 1024}))
+        Sjeme("PutniNalozi", T("PutniNalozi", {"PN_BROJ", "PN_DATUM", "PN_VOZAC", "PN_ZVANJE", "PN_RADI", "PN_U", "PN_PRAVAC", "PN_UMJESTO", "PN_TRAJANJE", "PN_AKONTACIJA", "PN_TROSKOVI"},
+              {"0001/2026", New Date(2026, 12, 1), "Ana Anic", "ekonomist", "sastanak", "Mostar", "Sarajevo-Mostar", "", "1 dan", "50", "firma"}))
+        Sjeme("PutniVozila", T("PutniVozila", {"PV_BROJ", "PV_DATUM", "PV_VOZAC", "PV_VOZAC2", "PV_RELACIJA", "PV_VOZILO", "PV_SJEDISTA", "PV_REGISTRACIJA"},
+              {"0001/2026", New Date(2026, 12, 1), "Ana Anic", "", "Sarajevo-Tuzla", "Golf", "5", "A12-K-345"}))
+        Sjeme("Nalozi_Zag", T("Zaglavlja", {"SEZ_ID", "SEZ_BROJ", "SEZ_DATUM", "SEZ_PARTNERID", "KUPAC", "AUTO", "SEZ_VOZAC", "SERVISER"},
+              {3, "RN-3", New Date(2026, 12, 2), "P-1", "Kupac d.o.o.", "Golf A12-K-345", "Ana Anic", "Majstor"}))
+        Sjeme("Nalozi_Sta", T("Stavke", {"SES_ID", "SES_SIFRA", "ART_NAZIV", "ART_JM", "SES_KOL", "SES_SERBR", "VRSTASERVISA", "SES_IZDATNICA"},
+              {11, "FILT-1", "Filter ulja", "kom", 1D, "", "1", "0"}))
+        Sjeme("Fakture_OP_Manager", T("Otplate", {"FAKTURA", "DATUM", "KUPAC", "PRIMALAC", "DATDOSP", "BRRATE", "IZNOS", "DOSPJELO", "PLACENO", "RAZLIKA"},
+              {"F-12", New Date(2026, 6, 1), "P-1", "Kupac d.o.o.", New Date(2026, 7, 1), 1, 600D, 100D, 50D, 50D}))
+        Sjeme("CRM_Artikal_Journal", T("Zurnal", {"Sifra", "Datum", "Dokument"}, {"A-1", New Date(2026, 11, 3), "Ponuda 7"}))
+        Sjeme("GridManagerIsporukaByte", T("Isporuke", {"RMZ_ID", "RMZ_DOK", "RMZ_ISPORUKA_STATUS"}, {21, "OTP-21", CShort(1)}))
+        Sjeme("GridPomocneEvidencije", T("Evidencije", {"SerBr", "Sifra", "Datum"}, {"SN-100", "A-1", New Date(2026, 10, 1)}))
+        Sjeme("SQLExportPivot_Procedure", T("Procedure", {"NAME", "FNAME"}, {"us_Prodaja", "Prodaja po grupama"}),
+              T("Parametri", {"sp_name", "p_name", "p_type", "p_value"}, {"us_Prodaja", "@Godina", "INT", ""}))
+        Sjeme("SQLExportPivot_Procedura_Byte", T("Rezultat", {"Grupa", "Iznos"}, {"Voce", 120D}, {"Povrce", 80D}))
+        Sjeme("SQLExportTree_Procedure", T("Procedure", {"NAME", "FNAME"}, {"us_Konta", "Kontni plan"}),
+              T("Parametri", {"sp_name", "p_name", "p_type", "p_value"}, {"us_Konta", "@Klasa", "VARCHAR", ""}))
+        Sjeme("SQLExportTree_Procedura_Byte", T("Stablo", {"ID", "ParentID", "Naziv"}, {1, 0, "Klasa 2"}, {2, 1, "Kupci"}))
+        Sjeme("SpisakUgradjenihDijelovaIzIstorije", T("Dijelovi", {"RMS_SIFRA", "NAZIV", "KOLICINA"}, {"FILT-1", "Filter ulja", 1D}, {"PL-2", "Plocice", 4D}))
+        Sjeme("Rascjep", T("Rascjep", {"SIFRA", "NAZIV", "KOLICINA"}, {"A-1", "Jabuke", 0D}))
+        Sjeme("Report_TKM", T("RobnoTablica", {"RBR", "RMZ_DATDOK", "VDNaziv", "RMS_IZLAZMPV"}, {1, New Date(2026, 12, 1), "Maloprodaja", 35.5D}))
+        Sjeme("GK_AnalizaRizikaPoGrupama", T("Rizik", {"Partner", "PartnerNaziv", "Grupa1", "Grupa2"}, {"P-1", "Kupac d.o.o.", 10D, 20D}))
+        Sjeme("Report_UCD_EvidencijaMaterijala", T("EvidencijaMaterijala", {"CT", "CTNAZIV", "JM", "ULAZ"}, {"7208", "Lim", "kg", 100D}))
+        Sjeme("Report_UCD_RazduzniList", T("RazduzniList", {"CT", "CTNAZIV", "JM", "IZLAZ"}, {"7208", "Lim", "kg", 40D}))
+        Sjeme("Dashboard_TopKupciDobavljaci", T("Top", {"vrsta", "Partner", "Saldo"}, {CShort(0), "Kupac d.o.o.", 500D}, {CShort(1), "Dobavljac d.o.o.", 900D}))
+        server = New CloudServer.Server(8733, seed, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+        modConstants.gFirmaGUID = Firma
+        modConstants.gOnlineOffLine = 1
+        modConstants.gServisiVozilaObjekatID = 1
+        modMain.GetUser.Ime = "Ana"
+        modMain.GetUser.Prezime = "Anic"
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        server.Stop()
+        Directory.Delete(seed, True)
+    End Sub
+
+    ' A table whose column types follow the values of its first row.
+    Public Shared Function T(ByVal ime As String, ByVal kolone As String(), ByVal ParamArray redovi As Object()()) As DataTable
+        Dim dt As New DataTable(ime)
+        For i As Integer = 0 To kolone.Length - 1
+            dt.Columns.Add(kolone(i), redovi(0)(i).GetType())
+        Next
+        For Each r In redovi
+            dt.Rows.Add(r)
+        Next
+        Return dt
+    End Function
+
+    Private Sub Sjeme(ByVal porodica As String, ByVal ParamArray tabele As DataTable())
+        Dim ds As New DataSet(porodica)
+        For Each tabela In tabele
+            ds.Tables.Add(tabela)
+        Next
+        ds.WriteXml(Path.Combine(seed, porodica & ".xml"), XmlWriteMode.WriteSchema)
+    End Sub
+End Class
+
+Public Class ScreensDTests
+    Implements IClassFixture(Of ScreensDServer)
+
+    Public Sub New(ByVal server As ScreensDServer)
+    End Sub
+
+    Private Shared Function Tabela(ByVal grid As DevExpress.XtraGrid.GridControl) As DataTable
+        Return CType(grid.DataSource, DataTable)
+    End Function
+
+    <Fact>
+    Public Sub DocManUploadTempFormMovesAScanToTheDocumentAndTellsTheCaller()
+        Dim dobijeno As String = ""
+        Using f As New DocManUploadTempForm With {.NoviOpis = "D: KAL-1", .Vrsta = DOCPARENT.RobnoMaterijalno, .DocID = 42,
+                                                  .SetDocCallback = Sub(id, doc) dobijeno = id & "|" & doc}
+            f.PopulateGrid()
+            Assert.Equal("sken1.pdf", Tabela(f.GControl).Rows(0)("Naziv"))
+            f.GView.FocusedRowHandle = 0
+            Assert.Equal("RobnoMaterijalno/42.pdf", f.Prenesi())
+        End Using
+        Assert.Equal("42|RobnoMaterijalno/42.pdf", dobijeno)
+    End Sub
+
+    <Fact>
+    Public Sub DocumentManagerListsAllDocumentsAtTheRoot()
+        Using f As New DocumentManager
+            f.PopulateGrid()
+            Assert.Equal("ugovor.pdf", Tabela(f.GControl).Rows(0)("Naziv"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PutniNaloziFormSavesANewOrderAndListsIt()
+        Using f As New PutniNaloziForm
+            f.PopulateGrid()
+            f.Novi()
+            f.txtPN_BROJ.Text = "0002/2026" : f.dePN_DATUM.EditValue = New Date(2026, 12, 5)
+            f.txtPN_VOZAC.Text = "Edo Edic" : f.txtPN_U.Text = "Banja Luka"
+            Assert.True(f.Snimi())
+            f.PopulateGrid()
+            Assert.Contains(Tabela(f.GControl).Rows.Cast(Of DataRow), Function(r) CStr(r("PN_BROJ")) = "0002/2026" AndAlso CStr(r("PN_U")) = "Banja Luka")
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PutniVozilaFormSavesANewOrderAndListsIt()
+        Using f As New PutniVozilaForm
+            f.PopulateGrid()
+            f.Novi()
+            f.txtPV_BROJ.Text = "0002/2026" : f.dePV_DATUM.EditValue = New Date(2026, 12, 5)
+            f.txtPV_VOZAC.Text = "Edo Edic" : f.txtPV_RELACIJA.Text = "Sarajevo-Zenica"
+            Assert.True(f.Snimi())
+            f.PopulateGrid()
+            Assert.Contains(Tabela(f.GControl).Rows.Cast(Of DataRow), Function(r) CStr(r("PV_BROJ")) = "0002/2026" AndAlso CStr(r("PV_RELACIJA")) = "Sarajevo-Zenica")
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SVNaloziFormListsTheOrdersAndTheLinesOfTheFocusedOne()
+        Using f As New SVNaloziForm With {.MyVS = 1}
+            f.PopulateGridZag()
+            Assert.Equal("RN-3", Tabela(f.GCZag).Rows(0)("SEZ_BROJ"))
+            Assert.Equal("FILT-1", Tabela(f.GCSta).Rows(0)("SES_SIFRA"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ALOtplatniPlanoviFormShowsTheBalancesOfThePeriod()
+        Using f As New ALOtplatniPlanoviForm
+            Dim dt = f.Prikazi(New Date(2026, 1, 1), New Date(2026, 12, 31), 0, False)
+            Assert.Equal("F-12", dt.Rows(0)("FAKTURA"))
+            Assert.Equal(50D, dt.Rows(0)("RAZLIKA"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CirkularnaPismaFormSavesALetterAndListsIt()
+        Using f As New CirkularnaPismaForm
+            f.txtBROJ.Text = "CP-1" : f.deDATUM.EditValue = New Date(2026, 12, 1)
+            f.txtPREDMET.Text = "Novi cjenovnik" : f.meTEKST.Text = "Postovani, od 1.1. vrijedi novi cjenovnik."
+            Assert.NotEqual(0, f.Snimi())
+            Assert.Contains(Tabela(f.GControl).Rows.Cast(Of DataRow), Function(r) CStr(r("PREDMET")) = "Novi cjenovnik")
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CRMArtikalFormShowsTheJournalOfTheArticle()
+        Using f As New CRMArtikalForm
+            Dim dt = f.Prikazi("A-1")
+            Assert.Equal("Ponuda 7", dt.Rows(0)("Dokument"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CallCentarFormSavesACallAndListsIt()
+        Using f As New CallCentarForm
+            f.txtPartner.Text = "P-1" : f.txtVrsta.Text = "Reklamacija" : f.cboNapomena.Text = "Nazvati sutra"
+            f.meOpis.Text = "Kupac trazi zamjenu" : f.ceZavrseno.Checked = False
+            Assert.NotEqual(0, f.Snimi())
+            Assert.Contains(Tabela(f.GControl).Rows.Cast(Of DataRow), Function(r) CStr(r("Partner")) = "P-1" AndAlso CStr(r("Opis")) = "Kupac trazi zamjenu")
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MenadzerIsporukaFormShowsTheDeliveriesOfTheMonth()
+        Using f As New MenadzerIsporukaForm
+            Dim dt = f.Prikazi(2026, 12, "", "", 0)
+            Assert.Equal("OTP-21", dt.Rows(0)("RMZ_DOK"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PomocneEvidencijeFormShowsTheRecordsOfASerialNumber()
+        Using f As New PomocneEvidencijeForm
+            Dim dt = f.Prikazi("SN-100", "", 0)
+            Assert.Equal("A-1", dt.Rows(0)("Sifra"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SQLFormPivotPutsTheProcedureResultInThePivot()
+        Using f As New SQLFormPivot
+            f.PopulateCBOProcedure()
+            Dim dt = f.Prikazi("us_Prodaja")
+            Assert.Equal(2, dt.Rows.Count)
+            Assert.Contains(f.Pivot.Fields.Cast(Of DevExpress.XtraPivotGrid.PivotGridField), Function(p) p.FieldName = "Iznos" AndAlso p.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SQLFormTreeViewPutsTheProcedureResultInTheTree()
+        Using f As New SQLFormTreeView
+            f.PopulateCBOProcedure()
+            Dim dt = f.Prikazi("us_Konta")
+            Assert.Equal("Kupci", dt.Rows(1)("Naziv"))
+            Assert.Equal(2, f.TLV.AllNodesCount)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub KanaliFormAddsAChannel()
+        Using f As New KanaliForm With {.myTip = 0}
+            Assert.Equal("", f.Snimi(True, "Web shop", Nothing))
+            f.PopulateGrids()
+            Assert.Contains(Tabela(f.GCKanali).Rows.Cast(Of DataRow), Function(r) CStr(r("Novi")) = "Web shop")
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DashboardRasporedFormGivesTheArrangementAsTheDashboardReadsIt()
+        Using f As New DashboardRasporedForm
+            f.cboMjesto1.EditValue = "ucTopKupci" : f.cboMjesto2.EditValue = "ucTopDobavljaci" : f.cboMjesto6.EditValue = "ucToDo"
+            Assert.Equal("ucTopKupci,ucTopDobavljaci,,,,ucToDo", f.Raspored())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CaptureFormHandsThePictureToTheCaller()
+        Dim dobijena As Image = Nothing
+        Using f As New CaptureForm With {.SetCaptureCallBack = Sub(s) dobijena = s}
+            f.Slika = New Bitmap(40, 30)
+            f.Prenesi()
+        End Using
+        Assert.Equal(40, dobijena.Width)
+    End Sub
+
+    <Fact>
+    Public Sub PrijenosnicaOdIstorijeVozilaGivesBackTheTickedParts()
+        Using f As New PrijenosnicaOdIstorijeVozila
+            Dim dt = f.Prikazi("WVWZZZ1JZ3W386752")
+            dt.Rows(1)("IZABERI") = True
+            Dim izabrane = f.Izabrane()
+            Assert.Equal(1, izabrane.Rows.Count)
+            Assert.Equal("PL-2", izabrane.Rows(0)("RMS_SIFRA"))
+            Assert.False(izabrane.Columns.Contains("IZABERI"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TransformacijaFormSendsTheFilledTable()
+        Using f As New TransformacijaForm With {.mySkladiste = 1}
+            Dim dt = f.PopulateGrid()
+            dt.Rows(0)("KOLICINA") = 5D
+            Assert.Equal("", f.Pokreni(New Date(2026, 12, 1), False))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PrenosElviLinFormSendsTheFileWithTheTickedParts()
+        Using f As New PrenosElviLinForm
+            f.ceSif.Checked = True : f.ceArtikli.Checked = True
+            f.seTrunc.EditValue = 0 : f.seNacinRobno.EditValue = 0
+            Assert.Equal("", f.Prenesi(New Byte() {1, 2, 3}))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TKMReportHasAColumnPerFieldOfTheBook()
+        Using r As New TKMReport(1, New Date(2026, 1, 1), New Date(2026, 12, 31), 0, 0, "", 2, 0, 0)
+            Assert.Equal("RobnoTablica", r.DataMember)
+            Assert.Equal(4, r.Detail.Controls.Count)
+            Assert.Equal(1, r.ReportFooter.Controls.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AnalizaRizikaGrupeRptHasAColumnPerFieldOfTheAnalysis()
+        Using r As New AnalizaRizikaGrupeRpt("x", "SviSveSva", New Date(2026, 1, 1), New Date(2026, 12, 31), True, 30, 60, 90, 120)
+            Assert.Equal("Rizik", r.DataMember)
+            Assert.Equal(4, r.Detail.Controls.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UCD_EvidMaterijalaReportShowsTheMaterialOfTheDocument()
+        Using r As New UCD_EvidMaterijalaReport(5)
+            Assert.Equal("EvidencijaMaterijala", r.DataMember)
+            Assert.Equal(4, r.Detail.Controls.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UCD_RazduzniListReportShowsTheLinesOfTheDocument()
+        Using r As New UCD_RazduzniListReport(5)
+            Assert.Equal("RazduzniList", r.DataMember)
+            Assert.Equal(4, r.Detail.Controls.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UcTopDobavljaciShowsTheSuppliers()
+        Using uc As New ucTopDobavljaci
+            uc.Osvjezi()
+            Dim kraj = Now.AddSeconds(20)
+            While uc.Pivot.DataSource Is Nothing AndAlso Now < kraj
+                Threading.Thread.Sleep(50)
+            End While
+            Dim dt = CType(uc.Pivot.DataSource, DataTable)
+            Assert.Equal(1, dt.Rows.Count)
+            Assert.Equal("Dobavljac d.o.o.", dt.Rows(0)("Partner"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PomocnaShowFormShowsTheCallersMessage()
+        Using f As New PomocnaShowForm("Fiskalizacija u toku...molimo pričekajte")
+            Assert.Equal("Fiskalizacija u toku...molimo pričekajte", f.lblPoruka.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PomocnaShow2FormShowsCaptionAndDescription()
+        Using f As New PomocnaShow2Form
+            f.SetCaption("Sinhronizacija")
+            f.SetDescription("Slanje računa u toku")
+            Assert.Equal("Sinhronizacija", f.ProgressPanel1.Caption)
+            Assert.Equal("Slanje računa u toku", f.ProgressPanel1.Description)
+        End Using
+    End Sub
+
+End Class
