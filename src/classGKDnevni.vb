@@ -6,7 +6,7 @@ Imports System.Threading
 ''' key SH_ID) refreshed through CloudRefreshByte and saved through CloudGK, and the structure of
 ''' the local journal table cachoGKMaster (GKM_*) that the journal forms clone and exchange.
 ''' </summary>
-Public Class classGKDnevni
+Partial Public Class classGKDnevni
 
     Public Shared cacheSchema As New DataTable, cacheSchema_Constructed As Boolean = False, cacheSchema_Datum As Date, cacheSchema_Tip As Integer = 0, cacheSchema_Nacin As Int16 = 0
 
