@@ -774,6 +774,79 @@ Public Class classServisiRM
         Javi("OsvjeziCallBack", dt, sOdgovor)
     End Sub
 
+    ''' <summary>
+    ''' The stock available for the lines of a document (ZagID) in the warehouse on the day: to the
+    ''' form's KontrolaRaspolozivostiCallBack(table, message).
+    ''' </summary>
+    Friend Sub KontrolaRaspolozivosti(ByVal ZagID As Integer, ByVal NaDan As Date, ByVal Skladiste As Integer)
+        Dim dt As DataTable = Nothing
+        Dim odgovor As String = String.Empty
+        Dim client As CloudRMServisi2.CloudRMServisi2Client = Servisi2()
+        Try
+            dt = client.Predracuni_KontrolaRaspolozivostiArtikala(gFirmaGUID, ZagID, NaDan, Skladiste, odgovor)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            odgovor = ex.Message
+        End Try
+        Javi("KontrolaRaspolozivostiCallBack", dt, odgovor)
+    End Sub
+
+    ''' <summary>The purchases of an article: to the form's PopulateGridNabavkeCallback(table, message).</summary>
+    Friend Sub PopulateGridNabavke(ByVal Sifra As String)
+        Dim dt As New DataTable
+        Dim sOdgovor As String = String.Empty
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            dt = client.ArtikalInfoNabavka(gFirmaGUID, Sifra, sOdgovor)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            sOdgovor = ex.Message
+        End Try
+        Javi("PopulateGridNabavkeCallback", dt, sOdgovor)
+    End Sub
+
+    ''' <summary>
+    ''' The purchases and supplier prices of an article (by code and original number): to the
+    ''' form's PopulateGridova_Nabavke_Cjenovnik_Callback(data set, message).
+    ''' </summary>
+    Friend Sub PopulateGridova_Nabavke_Cjenovnik(ByVal Sifra As String, ByVal OriginalBroj As String)
+        Dim ds As DataSet = Nothing
+        Dim poruka As String = String.Empty
+        Dim client As CloudRMServisi4.CloudRMServisi4Client = Servisi4()
+        Try
+            ds = client.ZbirneNar_GridoviNabavka_Cjenovnici(gFirmaGUID, Sifra, OriginalBroj)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            poruka = ex.Message
+        End Try
+        If _clientApp Is Nothing OrElse _clientApp.IsDisposed Then Exit Sub
+        Dim forma As Object = _clientApp
+        _clientApp.Invoke(New MethodInvoker(Sub() forma.PopulateGridova_Nabavke_Cjenovnik_Callback(ds, poruka)))
+    End Sub
+
+#End Region
+
+#Region " Zbirne narudzbe "
+
+    ''' <summary>
+    ''' Orders a quantity of an article from a supplier on a collective order line (new, or the
+    ''' change of one already ordered); the service's answer, empty when done.
+    ''' </summary>
+    Friend Shared Function ZbirneNar_Narucivanje_Snimi(ByVal ZagID As Integer, ByVal NasID As Integer, ByVal NasxID As Integer, ByVal Dobavljac As String,
+                                                      ByVal Sifra As String, ByVal Kolicina As Decimal, ByVal NC As Decimal, ByVal PojedinacnaIzmjena As Boolean) As String
+        Dim client As CloudRMServisi4.CloudRMServisi4Client = Servisi4()
+        Try
+            ZbirneNar_Narucivanje_Snimi = client.ZbirneNarSta_Narucivanje_Snimi(gFirmaGUID, ZagID, NasID, NasxID, Dobavljac, Sifra, Kolicina, NC, PojedinacnaIzmjena)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
 #End Region
 
 End Class
