@@ -4,7 +4,7 @@
 ''' copies the columns into the properties of the same name), and the firm's country and
 ''' municipality read from the city caches.
 ''' </summary>
-Public Class classMojaFirma
+Partial Public Class classMojaFirma
 
     Public Property Adresa As String
     Public Property BankaPlate As String
