@@ -51,3 +51,19 @@ Friend Class lj
         CjenovnikKlasa.PopulateGridCjenDobav("%")
     End Sub
 End Class
+
+''' <summary>
+''' The service work orders of a year choice (RadniNalogServisaForm): p01 0 the daily journal, 1 a
+''' range of years p02-p03, 2 the year p03; to the form's PopulateGridZagPrekoKlaseCallBack.
+''' </summary>
+Friend Class mh
+    Friend cob As RadniNalogServisaForm
+    Friend p01 As Short
+    Friend p02 As Short
+    Friend p03 As Short
+
+    Friend Sub PopulateGridZagRNServisa()
+        Dim dt As DataTable = classRMZag.PopulateGridZagRNServisa(96, p01, p03, p02)
+        cob.Invoke(New MethodInvoker(Sub() cob.PopulateGridZagPrekoKlaseCallBack(dt, String.Empty)))
+    End Sub
+End Class
