@@ -95,6 +95,14 @@ Public Class ClassTests
         Assert.True(New DS_UCD().Tables.Contains("DTSpedicija"))
     End Sub
 
+    <Fact>
+    Public Sub VisitDistanceIsTheGreatCircleDistanceShownInMetresOrKilometres()
+        Dim km As Double = LocationHelper.GetDistance(New DevExpress.XtraMap.GeoPoint(0, 0), New DevExpress.XtraMap.GeoPoint(0, 1))
+        Assert.InRange(km, 111.1, 111.3)
+        Assert.EndsWith(" m", LocationHelper.formatDistanceBetween(850))
+        Assert.EndsWith(" km", LocationHelper.formatDistanceBetween(km * 1000))
+    End Sub
+
 #If ISSUE8_CLASSES Then
     ' These need classes that are still on src/NotYetBuilt.props (they wait for the modules and the
     ' DevExpress stand-in); define ISSUE8_CLASSES once classSklad and classPartneri are in the
