@@ -418,7 +418,7 @@ Partial Public Class PartneriForm
     End Sub
 
 
-    Private Sub cmdDoc_Opening(sender As Object, e As System.ComponentModel.CancelEventArgs)
+    Private Sub cmdDoc_Opening(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles cmdDoc.Opening
         Dim View As DevExpress.XtraGrid.Views.Base.ColumnView = GCC.FocusedView
         Dim RowHnd = View.FocusedRowHandle
         Dim IDPartnerKase As Integer = NullToInt32(View.GetRowCellValue(RowHnd, colP_PLUKASE))
@@ -462,5 +462,40 @@ Partial Public Class PartneriForm
         ' Both coordinates are passed to DoubleFormat with precision 8.
         ceLatitude.EditValue = DoubleFormat(lat, 8)
         ceLongitude.EditValue = DoubleFormat(lon, 8)
+    End Sub
+
+    Private Sub ceKontrole_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) _
+        Handles CEVlasnik.KeyPress, ceAktivno.KeyPress, ceUPDVSistemu.KeyPress, ceZabraniFakturisanje.KeyPress
+        ' Enter on the check box moves focus to the next control instead of being handled by the box.
+        If Asc(e.KeyChar) = 13 Then
+            SendKeys.Send("{tab}")
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub GView_RowCountChanged(sender As Object, e As EventArgs) Handles GView.RowCountChanged
+        ButtonsEnabled()
+    End Sub
+
+    Private Sub btnPromjenaSifre_Click(sender As Object, e As EventArgs) Handles btnPromjenaSifre.Click
+        Using Pomozna As New PrijenosGrupeForm
+            Pomozna.StaraSifra = txtSifra.Text
+            Pomozna.Posiljalac = PrijenosGrupeForm.Posiljaoc.Partneri
+            ' The callback is set before the modal dialog opens. The dialog is disposed as soon as it closes.
+            Pomozna.SetPartnerCallBack = AddressOf ZamjenaSifreCallBack
+            Pomozna.ShowDialog()
+        End Using
+    End Sub
+
+    Private Sub PrintableComponent1_CreateReportHeaderArea(sender As Object, e As DevExpress.XtraPrinting.CreateAreaEventArgs) _
+        Handles PrintableComponent1.CreateReportHeaderArea
+        ' The screen title is centred in a box half the page wide; the firm name sits top left.
+        Dim textH As DevExpress.XtraPrinting.TextBrick = e.Graph.DrawString(Me.Text, Color.Navy, New RectangleF(e.Graph.ClientPageSize.Width \ 4 + 40, 0, e.Graph.ClientPageSize.Width \ 2, 40), DevExpress.XtraPrinting.BorderSide.None)
+        textH.Font = New Font("Tahoma", 14, FontStyle.Bold)
+        textH.StringFormat = New DevExpress.XtraPrinting.BrickStringFormat(StringAlignment.Center)
+        
+        Dim textF As DevExpress.XtraPrinting.TextBrick = e.Graph.DrawString(GetFirma.FirmaIme, Color.Black, New RectangleF(0, 0, 150, 25), DevExpress.XtraPrinting.BorderSide.None)
+        textF.Font = New Font("Tahoma", 8.25, FontStyle.Regular)
+        textF.StringFormat = New DevExpress.XtraPrinting.BrickStringFormat(StringAlignment.Near)
     End Sub
 End Class

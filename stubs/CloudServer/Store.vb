@@ -1,6 +1,7 @@
 ' Stand-in cloud server: what it answers comes from what callers sent. DataSets and tables that an
 ' operation receives are kept per company under the operation's family (the name without its verb:
-' Obrazac1450_Snimi, _Load, _Grid and _Brisi are one family); reads give back what was kept, deletes
+' Obrazac1450_Snimi, _Load, _Grid and _Brisi are one family); reads give back what was kept, filtered
+' by the values they pass (a column of the same name, or an id against the first column), deletes
 ' remove it, and a save that returns an id gives the next free one.
 Imports System.IO
 Imports System.Reflection
@@ -15,17 +16,12 @@ Public Class Store
 
     Private Shared ReadOnly Brisanja As String() = {"Obrisi", "Brisi", "Delete", "Remove", "Izbrisi"}
     Private Shared ReadOnly Snimanja As String() = {"Snimi", "Save", "Insert", "Update", "Izmjeni", "Dodaj", "Add", "Set", "Upisi", "Kreiraj", "Create", "Spremi"}
-    Private Shared ReadOnly Citanja As String() = {"Get", "Load", "Grid", "Lista", "Populate", "Popis", "Read", "Ucitaj", "Vrati", "Prikazi", "Show", "Daj", "Select"}
+    Private Shared ReadOnly Citanja As String() = {"Get", "Load", "Refresh", "Grid", "Lista", "Populate", "Popis", "Read", "Ucitaj", "Vrati", "Prikazi", "Show", "Daj", "Select"}
 
     ' company -> family -> kept data
     Private ReadOnly _podaci As New Dictionary(Of String, Dictionary(Of String, DataSet))(StringComparer.OrdinalIgnoreCase)
     Private ReadOnly _brojaci As New Dictionary(Of String, Integer)(StringComparer.OrdinalIgnoreCase)
-    Private ReadOnly _zip As MethodInfo
     Private ReadOnly _lock As New Object()
-
-    Public Sub New(zip As MethodInfo)
-        _zip = zip
-    End Sub
 
     ''' <summary>Seeds families from DataSet XML files: FOLDER\Family.xml for every company, FOLDER\company\Family.xml for one.</summary>
     Public Sub Seed(folder As String)
@@ -88,42 +84,72 @@ Public Class Store
         Dim vrsta = Razlozi(op.Name, porodica)
         Dim firma = ulaz.Where(Function(p) p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) >= 0 AndAlso TypeOf p.Value Is String).Select(Function(p) CStr(p.Value)).FirstOrDefault()
         If firma Is Nothing Then firma = ""
-        Dim filteri = ulaz.Where(Function(p) p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) < 0 AndAlso p.Value IsNot Nothing AndAlso (TypeOf p.Value Is String OrElse p.Value.GetType().IsPrimitive OrElse TypeOf p.Value Is Decimal OrElse TypeOf p.Value Is Guid) AndAlso Not {"", "-1", "0"}.Contains(CStr(p.Value))).ToList()
+        ' The values sent (not the ByRef ones, which come back): scalars filter a read or a delete, and a save of scalars alone keeps them.
+        Dim povratni = op.Params.Where(Function(p) p.IsByRef).Select(Function(p) p.Name).ToList()
+        Dim skalari = ulaz.Where(Function(p) Not povratni.Contains(p.Key) AndAlso p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) < 0 AndAlso p.Value IsNot Nothing AndAlso (TypeOf p.Value Is String OrElse p.Value.GetType().IsPrimitive OrElse TypeOf p.Value Is Decimal OrElse TypeOf p.Value Is Guid)).ToList()
+        Dim filteri = skalari.Where(Function(p) Not TypeOf p.Value Is Boolean AndAlso Not {"", "-1", "0"}.Contains(Convert.ToString(p.Value))).ToList()
+        ' A delete or a read of one record (Load, Get ...) takes an id that names no column as the key (first column).
+        Dim poKljucu = vrsta = VrstaOperacije.Brisanje OrElse {"Load", "Get", "Ucitaj", "Vrati", "Daj"}.Any(Function(g) op.Name.IndexOf(g, StringComparison.OrdinalIgnoreCase) >= 0)
         Dim izlaz As New Dictionary(Of String, Object)
         SyncLock _lock
-            Dim noviId As Integer = 0
+            Dim id As Object = Nothing
             Dim podaci = ulaz.Values.Where(Function(v) TypeOf v Is DataSet OrElse TypeOf v Is DataTable).ToList()
-            If vrsta = VrstaOperacije.Snimanje OrElse podaci.Count > 0 Then
+            If vrsta = VrstaOperacije.Snimanje AndAlso podaci.Count = 0 Then
+                ' A save of plain values keeps them as one row; flags such as isNew are not data.
+                Dim red As New DataTable(porodica)
+                For Each p In skalari.Where(Function(x) Not TypeOf x.Value Is Boolean)
+                    red.Columns.Add(p.Key, p.Value.GetType())
+                Next
+                If red.Columns.Count > 0 Then
+                    red.Rows.Add(red.Columns.Cast(Of DataColumn)().Select(Function(c) ulaz(c.ColumnName)).ToArray())
+                    podaci.Add(red)
+                End If
+            End If
+            If podaci.Count > 0 AndAlso vrsta <> VrstaOperacije.Brisanje Then
                 Dim kljuc = firma & "|" & porodica
                 Dim ds = Kept(firma, porodica, True)
-                noviId = Math.Max(If(_brojaci.ContainsKey(kljuc), _brojaci(kljuc), 0), NajveciId(ds)) + 1
-                _brojaci(kljuc) = noviId
+                Dim brojac = Math.Max(If(_brojaci.ContainsKey(kljuc), _brojaci(kljuc), 0), NajveciId(ds))
+                Dim noviKljucevi As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
                 For Each v In podaci
-                    If TypeOf v Is DataSet Then
-                        For Each t As DataTable In CType(v, DataSet).Tables
-                            Spoji(ds, t, noviId)
-                        Next
-                    Else
-                        Spoji(ds, CType(v, DataTable), noviId)
-                    End If
+                    For Each t In If(TypeOf v Is DataSet, CType(v, DataSet).Tables.Cast(Of DataTable)().ToArray(), {CType(v, DataTable)})
+                        Dim k = Spoji(ds, t, brojac, noviKljucevi)
+                        If id Is Nothing Then id = k
+                    Next
                 Next
+                _brojaci(kljuc) = brojac
             ElseIf vrsta = VrstaOperacije.Brisanje Then
                 Dim ds = Kept(firma, porodica, False)
                 If ds IsNot Nothing Then
                     For Each t As DataTable In ds.Tables
-                        For Each r In Odabrani(t, filteri, filteri.Count = 0)
+                        For Each r In Odabrani(t, filteri, Kljuc(ds, poKljucu), filteri.Count = 0 AndAlso podaci.Count = 0)
                             t.Rows.Remove(r)
+                        Next
+                    Next
+                    ' Rows sent to a delete name the kept rows of their table by key (first column).
+                    For Each v In podaci
+                        For Each ulazna In If(TypeOf v Is DataSet, CType(v, DataSet).Tables.Cast(Of DataTable)().ToArray(), {CType(v, DataTable)})
+                            Dim t = ds.Tables(ulazna.TableName)
+                            If t Is Nothing OrElse ulazna.Columns.Count = 0 Then Continue For
+                            Dim kljucevi = ulazna.Rows.Cast(Of DataRow)().Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) Convert.ToString(r(0))).ToList()
+                            For Each r In t.Rows.Cast(Of DataRow)().Where(Function(x) kljucevi.Contains(Convert.ToString(x(0)))).ToList()
+                                t.Rows.Remove(r)
+                            Next
                         Next
                     Next
                 End If
             End If
-            Dim pogled = NapraviPogled(Kept(firma, porodica, False), porodica, filteri)
-            If op.ReturnType IsNot Nothing Then izlaz("") = Napravi(op.ReturnType, "Result", pogled, vrsta, noviId)
+            Dim pogled = NapraviPogled(Kept(firma, porodica, False), porodica, If(vrsta = VrstaOperacije.Citanje, filteri, New List(Of KeyValuePair(Of String, Object))), Kljuc(Kept(firma, porodica, False), poKljucu))
+            If op.ReturnType IsNot Nothing Then izlaz("") = Napravi(op.ReturnType, "Result", pogled, vrsta, id)
             For Each p In op.Params.Where(Function(x) x.IsByRef)
-                izlaz(p.Name) = Napravi(p.Type, p.Name, pogled, vrsta, noviId, ulaz(p.Name))
+                izlaz(p.Name) = Napravi(p.Type, p.Name, pogled, vrsta, id, ulaz(p.Name))
             Next
         End SyncLock
         Return izlaz
+    End Function
+
+    Private Shared Function Kljuc(ds As DataSet, poKljucu As Boolean) As String
+        If Not poKljucu OrElse ds Is Nothing OrElse ds.Tables.Count = 0 OrElse ds.Tables(0).Columns.Count = 0 Then Return Nothing
+        Return ds.Tables(0).Columns(0).ColumnName
     End Function
 
     Private Shared Function NajveciId(ds As DataSet) As Integer
@@ -141,46 +167,72 @@ Public Class Store
         Return {GetType(Integer), GetType(Long), GetType(Short), GetType(Decimal)}.Contains(t)
     End Function
 
-    ''' <summary>Keeps an incoming table: a row whose first column matches a kept row replaces it, others are added; an empty numeric key gets the new id.</summary>
-    Private Shared Sub Spoji(ds As DataSet, ulaz As DataTable, noviId As Integer)
+    ''' <summary>
+    ''' Keeps an incoming table and gives the key of its first row: a row whose first column matches a kept row
+    ''' replaces it, others are added; an empty or negative numeric key gets the next free id, and later tables'
+    ''' columns of that name (e.g. the items' header id) follow it.
+    ''' </summary>
+    Private Shared Function Spoji(ds As DataSet, ulaz As DataTable, ByRef brojac As Integer, noviKljucevi As Dictionary(Of String, Object)) As Object
+        Dim prvi As Object = Nothing
+        If ulaz.Columns.Count = 0 Then Return Nothing
         Dim t = ds.Tables(ulaz.TableName)
         If t Is Nothing Then
             t = ulaz.Clone()
             t.PrimaryKey = Nothing
+            t.Constraints.Clear()
             For Each c As DataColumn In t.Columns
                 c.AutoIncrement = False
                 c.ReadOnly = False
             Next
             ds.Tables.Add(t)
         End If
+        Dim imeKljuca = ulaz.Columns(0).ColumnName
         For Each r As DataRow In ulaz.Rows
             If r.RowState = DataRowState.Deleted Then Continue For
-            Dim kljuc = If(ulaz.Columns.Count > 0, r(0), Nothing)
-            If ulaz.Columns.Count > 0 AndAlso IsNumeric(ulaz.Columns(0).DataType) AndAlso (IsDBNull(kljuc) OrElse CLng(kljuc) <= 0) Then kljuc = noviId
-            Dim postojeci = If(IsDBNull(kljuc) OrElse kljuc Is Nothing, Nothing, t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Object.Equals(x(0), kljuc) OrElse CStr(x(0)) = CStr(kljuc)))
+            Dim kljuc = r(0)
+            If IsNumeric(ulaz.Columns(0).DataType) AndAlso (IsDBNull(kljuc) OrElse CLng(kljuc) <= 0) Then
+                brojac += 1
+                noviKljucevi(imeKljuca & "|" & Convert.ToString(kljuc)) = brojac
+                kljuc = brojac
+            End If
+            Dim postojeci = If(IsDBNull(kljuc), Nothing, t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x(0)) = Convert.ToString(kljuc)))
             Dim novi = If(postojeci, t.NewRow())
             For Each c As DataColumn In ulaz.Columns
-                If t.Columns.Contains(c.ColumnName) Then novi(c.ColumnName) = r(c)
+                If Not t.Columns.Contains(c.ColumnName) Then Continue For
+                Dim v = r(c)
+                Dim nov As Object = Nothing
+                If c.Ordinal > 0 AndAlso noviKljucevi.TryGetValue(c.ColumnName & "|" & Convert.ToString(v), nov) Then v = nov
+                novi(c.ColumnName) = v
             Next
-            If ulaz.Columns.Count > 0 AndAlso Not IsDBNull(kljuc) Then novi(0) = kljuc
+            novi(0) = kljuc
             If postojeci Is Nothing Then t.Rows.Add(novi)
+            If prvi Is Nothing Then prvi = kljuc
         Next
         t.AcceptChanges()
-    End Sub
+        Return prvi
+    End Function
 
-    Private Shared Function Odabrani(t As DataTable, filteri As List(Of KeyValuePair(Of String, Object)), svi As Boolean) As List(Of DataRow)
-        Dim vazeci = filteri.Where(Function(f) t.Columns.Contains(f.Key)).ToList()
+    ''' <summary>The rows that the filters name: a filter matches the column of its name, or else an id (a name ending in ID) matches the key column (the first column of the family's first table), where given.</summary>
+    Private Shared Function Odabrani(t As DataTable, filteri As List(Of KeyValuePair(Of String, Object)), kljuc As String, svi As Boolean) As List(Of DataRow)
+        Dim vazeci As New List(Of KeyValuePair(Of String, Object))
+        For Each f In filteri
+            If t.Columns.Contains(f.Key) Then
+                vazeci.Add(f)
+            ElseIf kljuc IsNot Nothing AndAlso f.Key.EndsWith("ID", StringComparison.OrdinalIgnoreCase) AndAlso t.Columns.Contains(kljuc) Then
+                vazeci.Add(New KeyValuePair(Of String, Object)(kljuc, f.Value))
+            End If
+        Next
         If vazeci.Count = 0 Then Return If(svi, t.Rows.Cast(Of DataRow)().ToList(), New List(Of DataRow))
-        Return t.Rows.Cast(Of DataRow)().Where(Function(r) vazeci.All(Function(f) String.Equals(CStr(If(IsDBNull(r(f.Key)), "", r(f.Key))), CStr(f.Value), StringComparison.OrdinalIgnoreCase))).ToList()
+        Return t.Rows.Cast(Of DataRow)().Where(Function(r) vazeci.All(Function(f) String.Equals(Convert.ToString(r(f.Key)), Convert.ToString(f.Value), StringComparison.OrdinalIgnoreCase))).ToList()
     End Function
 
     ''' <summary>A copy of the kept data with the rows that the read's filters name; at least one table, since callers index Tables(0).</summary>
-    Private Shared Function NapraviPogled(ds As DataSet, porodica As String, filteri As List(Of KeyValuePair(Of String, Object))) As DataSet
+    Private Shared Function NapraviPogled(ds As DataSet, porodica As String, filteri As List(Of KeyValuePair(Of String, Object)), kljuc As String) As DataSet
         Dim kopija As New DataSet(If(ds Is Nothing, porodica, ds.DataSetName))
         If ds IsNot Nothing Then
             For Each t As DataTable In ds.Tables
                 Dim nova = t.Clone()
-                For Each r In Odabrani(t, filteri, True)
+                For Each r In Odabrani(t, filteri, kljuc, True)
                     nova.ImportRow(r)
                 Next
                 kopija.Tables.Add(nova)
@@ -190,10 +242,10 @@ Public Class Store
         Return kopija
     End Function
 
-    Private Function Napravi(t As Type, ime As String, pogled As DataSet, vrsta As VrstaOperacije, noviId As Integer, Optional poslano As Object = Nothing) As Object
+    Private Function Napravi(t As Type, ime As String, pogled As DataSet, vrsta As VrstaOperacije, id As Object, Optional poslano As Object = Nothing) As Object
         If t Is GetType(String) Then
             ' ByRef messages stay empty on success; other ByRef strings keep what the caller sent.
-            If ime = "Result" OrElse ime.IndexOf("mess", StringComparison.OrdinalIgnoreCase) >= 0 OrElse ime.IndexOf("msg", StringComparison.OrdinalIgnoreCase) >= 0 OrElse ime.IndexOf("poruk", StringComparison.OrdinalIgnoreCase) >= 0 OrElse ime.IndexOf("gresk", StringComparison.OrdinalIgnoreCase) >= 0 OrElse ime.IndexOf("err", StringComparison.OrdinalIgnoreCase) >= 0 Then Return ""
+            If ime.EndsWith("Result") OrElse ime.IndexOf("odgovor", StringComparison.OrdinalIgnoreCase) >= 0 OrElse ime.IndexOf("mess", StringComparison.OrdinalIgnoreCase) >= 0 OrElse ime.IndexOf("msg", StringComparison.OrdinalIgnoreCase) >= 0 OrElse ime.IndexOf("poruk", StringComparison.OrdinalIgnoreCase) >= 0 OrElse ime.IndexOf("gresk", StringComparison.OrdinalIgnoreCase) >= 0 OrElse ime.IndexOf("err", StringComparison.OrdinalIgnoreCase) >= 0 Then Return ""
             Return If(poslano, "")
         End If
         If t Is GetType(DataSet) OrElse t.IsSubclassOf(GetType(DataSet)) Then
@@ -203,24 +255,33 @@ Public Class Store
             Return typed
         End If
         If t Is GetType(DataTable) Then Return pogled.Tables(0)
-        If t Is GetType(Byte()) Then Return If(_zip Is Nothing, New Byte() {}, CType(_zip.Invoke(Nothing, {pogled}), Byte()))
-        If t Is GetType(Boolean) Then Return True
+        If t Is GetType(Byte()) Then Return Zip.Spakuj(pogled)
+        If t Is GetType(Boolean) Then Return vrsta <> VrstaOperacije.Citanje OrElse pogled.Tables(0).Rows.Count > 0
         If t Is GetType(Date) Then Return Date.Now
         If {GetType(Integer), GetType(Long), GetType(Short), GetType(Decimal), GetType(Double), GetType(Single), GetType(Byte)}.Contains(t) Then
-            Return Convert.ChangeType(If(vrsta = VrstaOperacije.Snimanje, noviId, pogled.Tables(0).Rows.Count), t)
+            ' A save gives the id of the row it kept, a read or a delete the number of rows that it names.
+            Dim broj As Object = If(vrsta = VrstaOperacije.Snimanje AndAlso id IsNot Nothing AndAlso IsNumeric(id.GetType()), id, pogled.Tables(0).Rows.Count)
+            Return Convert.ChangeType(broj, t)
         End If
         If t.IsEnum Then Return [Enum].ToObject(t, 0)
         If t.IsArray Then Return Array.CreateInstance(t.GetElementType(), 0)
         If JeMessageContract(t) Then
             Dim o = Activator.CreateInstance(t)
             For Each c In Clanovi(t)
-                Postavi(c.Item5, o, Napravi(c.Item3, c.Item1, pogled, vrsta, noviId))
+                Postavi(c.Item5, o, Napravi(c.Item3, c.Item1, pogled, vrsta, id))
             Next
             Return o
         End If
         If t.IsValueType Then Return Activator.CreateInstance(t)
-        If t.GetConstructor(Type.EmptyTypes) IsNot Nothing Then Return Activator.CreateInstance(t)
-        Return Nothing
+        If t.GetConstructor(Type.EmptyTypes) Is Nothing Then Return Nothing
+        Dim objekat = Activator.CreateInstance(t)
+        If t.GetCustomAttribute(Of Runtime.Serialization.DataContractAttribute)() IsNot Nothing Then
+            ' A data contract body (e.g. XResponseBody): its DataSets, tables, bytes and strings as the operation's own.
+            For Each f In t.GetFields(BindingFlags.Public Or BindingFlags.Instance).Where(Function(x) {GetType(DataSet), GetType(DataTable), GetType(Byte()), GetType(String)}.Contains(x.FieldType))
+                f.SetValue(objekat, Napravi(f.FieldType, f.Name, pogled, vrsta, id))
+            Next
+        End If
+        Return objekat
     End Function
 
 End Class

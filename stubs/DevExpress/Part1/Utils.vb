@@ -96,7 +96,13 @@ Namespace DevExpress.Utils
         Friend Sub ApplyTo(c As Control)
             If _font IsNot Nothing AndAlso Options.UseFont Then c.Font = _font
             If Not _foreColor.IsEmpty AndAlso Options.UseForeColor Then c.ForeColor = _foreColor
-            If Not _backColor.IsEmpty AndAlso Options.UseBackColor Then c.BackColor = _backColor
+            If Not _backColor.IsEmpty AndAlso Options.UseBackColor Then
+                Try
+                    c.BackColor = _backColor
+                Catch ex As ArgumentException
+                    ' A control that cannot be see-through keeps its own colour.
+                End Try
+            End If
         End Sub
 
         Friend Function ContentAlignment() As System.Drawing.ContentAlignment
@@ -178,8 +184,8 @@ Namespace DevExpress.Utils
             Me.Y = y
         End Sub
 
-        Public Property X As Single
-        Public Property Y As Single
+        Friend ReadOnly X As Single
+        Friend ReadOnly Y As Single
     End Class
 
     Public Class KeyShortcut
@@ -187,57 +193,47 @@ Namespace DevExpress.Utils
             Me.Key = key
         End Sub
 
-        Public ReadOnly Property Key As Keys
+        Friend ReadOnly Key As Keys
     End Class
 
+    ' Images by index, with the names the designer gives them.
     Public Class ImageCollection
         Inherits Component
         Implements ISupportInitialize
-
-        Private ReadOnly _list As New ImageList()
 
         Public Sub New(container As IContainer)
             If container IsNot Nothing Then container.Add(Me)
         End Sub
 
-        Public ReadOnly Property Images As ImageList.ImageCollection
-            Get
-                Return _list.Images
-            End Get
-        End Property
-
+        Public ReadOnly Property Images As New ImageCollectionImages
         Public Property ImageSize As Size
-            Get
-                Return _list.ImageSize
-            End Get
-            Set(value As Size)
-                _list.ImageSize = value
-            End Set
-        End Property
-
         Public Property ImageStream As ImageCollectionStreamer
 
         Public Sub InsertGalleryImage(name As String, path As String, image As Image, index As Integer)
             If image Is Nothing Then Return
-            If index < 0 OrElse index > _list.Images.Count Then index = _list.Images.Count
-            If index = _list.Images.Count Then
-                _list.Images.Add(name, image)
-            Else
-                Dim all As New List(Of Image)
-                For i = 0 To _list.Images.Count - 1
-                    all.Add(_list.Images(i))
-                Next
-                all.Insert(index, image)
-                _list.Images.Clear()
-                _list.Images.AddRange(all.ToArray())
-                _list.Images.SetKeyName(index, name)
-            End If
+            Images.Insert(index, name, image)
         End Sub
 
         Private Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 
         Private Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+    Public Class ImageCollectionImages
+        Private ReadOnly _images As New List(Of Image)
+        Private ReadOnly _names As New Dictionary(Of Integer, String)
+
+        ' Names an image; the name is kept for the index even while the image is not (yet) there.
+        Public Sub SetKeyName(index As Integer, name As String)
+            _names(index) = name
+        End Sub
+
+        Friend Sub Insert(index As Integer, name As String, image As Image)
+            index = Math.Max(0, Math.Min(index, _images.Count))
+            _images.Insert(index, image)
+            _names(index) = name
         End Sub
     End Class
 
@@ -254,8 +250,9 @@ Namespace DevExpress.Utils
         [SuperTip]
     End Enum
 
-    Public Class ToolTipLocation
-    End Class
+    Public Enum ToolTipLocation
+        [Default]
+    End Enum
 
     ' Shows tool tips of the controls it is given, like a Windows Forms ToolTip.
     Public Class ToolTipController
@@ -340,8 +337,8 @@ Namespace DevExpress.Utils
             Me.Text = text
         End Sub
 
-        Public ReadOnly Property [Object] As Object
-        Public ReadOnly Property Text As String
+        Friend ReadOnly [Object] As Object
+        Friend ReadOnly Text As String
     End Class
 
     Public Class SuperToolTip
