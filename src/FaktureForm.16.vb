@@ -971,4 +971,51 @@ Partial Public Class FaktureForm
         End If
 
     End Sub
+
+    Private Sub cm_Email_Click(sender As Object, e As EventArgs) Handles cm_Email.Click
+        If Not (GVZag.FocusedRowHandle = Int32.MinValue Or GVZag.FocusedRowHandle = -2147483646) Then
+            Dim mPartnerMail As String = ""
+
+            ' Without a partner e-mail address, a warning names the partner and no mail is
+            ' prepared.
+            mPartnerMail = NullToPrazno(classPartneri.cachePartneri.Rows.Find(GVZag.GetFocusedRowCellValue(colRMZ_PARTNER)).Item("P_EMAIL"))
+
+            ' Otvaranje email-a samo ako postoji email Adresa kod Partnera
+            If String.IsNullOrEmpty(mPartnerMail) Then
+                WarningMessage(String.Format("{0} {1} {2}", LR(1327, -1), LR(2034, -1).ToLower, GVZag.GetFocusedRowCellValue(colPARTNERNAZIV)))
+                Return
+            End If
+
+            ' Poziv forme
+            SlanjeEmaila_bez_i_sa_CC(mPartnerMail, "")
+
+        End If
+
+    End Sub
+
+    Private Sub cm_EmailSaListom_Click(sender As Object, e As EventArgs) Handles cm_EmailSaListom.Click
+        If Not (GVZag.FocusedRowHandle = Int32.MinValue Or GVZag.FocusedRowHandle = -2147483646) Then
+            Dim mPartnerMail As String = ""
+
+            ' Unlike the plain e-mail, an empty partner address is passed on to the copy form
+            ' here.
+            mPartnerMail = NullToPrazno(classPartneri.cachePartneri.Rows.Find(GVZag.GetFocusedRowCellValue(colRMZ_PARTNER)).Item("P_EMAIL"))
+
+            ' Poziv forme
+            Using f1 As New SlanjeEmailaCCForm
+                f1.PartnerToEmail = mPartnerMail
+                f1.SetEmailCallBack = AddressOf SlanjeEmailaCCCallback
+                f1.ShowDialog(Me)
+            End Using
+
+        End If
+    End Sub
+
+    Private Sub SlanjeEmailaCCCallback(OsnovniEMail As String, Emailovi As String)
+        SlanjeEmaila_bez_i_sa_CC(OsnovniEMail, Emailovi)
+    End Sub
+
+    Private Sub cm_KreirajStornoDok_Click(sender As Object, e As EventArgs) Handles cm_KreirajStornoDok.Click
+        KreirajKopijuDokumenta(True)
+    End Sub
 End Class

@@ -870,4 +870,18 @@ Partial Public Class GKSingleBLForm
         txtPartner.Text = sifra
         lbnPartner.Text = Naziv
     End Sub
+
+    ''' <summary>
+    ''' Cancelling stops the form from entering help mode when the title-bar help button is pressed.
+    ''' </summary>
+    Private Sub GKSingleBLForm_HelpButtonClicked(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.HelpButtonClicked
+        e.Cancel = True
+    End Sub
+
+    Private Sub deDatumNaloga_Validated(sender As Object, e As EventArgs) Handles deDatumDok.Validated, deDatumNaloga.Validated
+        Dim D As DevExpress.XtraEditors.DateEdit = CType(sender, DevExpress.XtraEditors.DateEdit)
+        If D.EditValue <> Nothing Then
+            ProvjeriTekucuGodinu(D.EditValue)
+        End If
+    End Sub
 End Class

@@ -549,4 +549,29 @@ Partial Public Class ObracunPlataForm
     Private Sub cm_print_Click(sender As Object, e As EventArgs) Handles cm_print.Click
         PRINTAJ()
     End Sub
+
+    Private Sub GVSta_CustomDrawRowIndicator(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowIndicatorCustomDrawEventArgs) Handles GVSta.CustomDrawRowIndicator
+        ' The invalid row handle is shaded red; data rows show their number.
+        If e.RowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
+            e.Handled = True
+            e.Painter.DrawObject(e.Info)
+            Dim rect As Rectangle = e.Bounds
+            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), rect)
+            rect.Height = rect.Height - 1
+            rect.Width = rect.Width - 1
+            e.Cache.DrawRectangle(Pens.Red, rect)
+        End If
+        If e.RowHandle >= 0 Then
+            e.Info.DisplayText = (e.RowHandle + 1).ToString
+        End If
+    End Sub
+
+    Private Sub GVObracuni_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GVObracuni.FocusedRowChanged
+        ' The items follow the focused payroll header.
+        If GVObracuni.FocusedRowHandle >= 0 Then
+            PopulateGridStavke(GVObracuni.GetRowCellValue(GVObracuni.FocusedRowHandle, colPLZ_IDzag))
+        Else
+            GCSta.DataSource = Nothing
+        End If
+    End Sub
 End Class

@@ -297,4 +297,20 @@ Partial Public Class SkladForm
         textF.Font = New Font("Tahoma", 8.25, FontStyle.Regular)
         textF.StringFormat = New DevExpress.XtraPrinting.BrickStringFormat(StringAlignment.Near)
     End Sub
+
+    Private Sub GViewPrava_CustomDrawRowIndicator(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowIndicatorCustomDrawEventArgs) Handles GViewPrava.CustomDrawRowIndicator
+        ' The invalid row handle is shaded red; data rows show their number.
+        If e.RowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
+            e.Handled = True
+            e.Painter.DrawObject(e.Info)
+            Dim rect As Rectangle = e.Bounds
+            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), rect)
+            rect.Height = rect.Height - 1
+            rect.Width = rect.Width - 1
+            e.Cache.DrawRectangle(Pens.Red, rect)
+        End If
+        If e.RowHandle >= 0 Then
+            e.Info.DisplayText = (e.RowHandle + 1).ToString
+        End If
+    End Sub
 End Class

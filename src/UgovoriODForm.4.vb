@@ -421,4 +421,39 @@ Partial Public Class UgovoriODForm
         ' The rates of the chosen entity are set and recomputed as when the non-resident box changes.
         chkNerezidenti_CheckedChanged(chkNerezidenti, EventArgs.Empty)
     End Sub
+
+    Private Sub cm_Opening(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles cm.Opening
+        ' A row without a document can get one; a row with a document can be opened or have it removed.
+        If NullToPrazno(GView.GetRowCellValue(GView.FocusedRowHandle, colUG_DDC)) = "" Then
+            cm_new.Enabled = True
+            cm_view.Enabled = False
+            cm_new_temp.Enabled = True
+            cm_brisi.Enabled = False
+        Else
+            cm_new.Enabled = False
+            cm_view.Enabled = True
+            cm_new_temp.Enabled = False
+            cm_brisi.Enabled = True
+        End If
+    End Sub
+
+    Private Sub cm_view_Click(sender As Object, e As EventArgs) Handles cm_view.Click
+        Dim docStr As String = NullToPrazno(GView.GetRowCellValue(GView.FocusedRowHandle, colUG_DDC))
+        If Not String.IsNullOrWhiteSpace(docStr) Then
+            classDocumentManager.Open(docStr)
+        End If
+    End Sub
+
+    Private Sub cm_brisi_Click(sender As Object, e As EventArgs) Handles cm_brisi.Click
+        Dim docStr As String = NullToPrazno(GView.GetRowCellValue(GView.FocusedRowHandle, colUG_DDC))
+        If Not String.IsNullOrWhiteSpace(docStr) Then
+            ' The stored value is "archive path/document name".
+            Dim ind As Int32 = docStr.IndexOf("/")
+            Dim errStr As String = classDocumentManager.DeleteDocument(docStr.Substring(0, ind), docStr.Substring(ind + 1))
+            If String.IsNullOrWhiteSpace(errStr) Then
+                GView.SetRowCellValue(GView.FocusedRowHandle, colUG_DDC, String.Empty)
+                GView.SetRowCellValue(GView.FocusedRowHandle, colDOCFLAG, 0)
+            End If
+        End If
+    End Sub
 End Class
