@@ -598,4 +598,54 @@ Partial Public Class NarudzbeDobavForm
         txtDobavljac.Text = sifra
         lbnDobavljac.Text = Naziv
     End Sub
+
+    Private Sub cm_newTemp_Click(sender As Object, e As EventArgs) Handles cm_newTemp.Click
+        Dim frm As DocManUploadTempForm
+        Dim SourceView As DevExpress.XtraGrid.Views.Base.ColumnView = GCZag.FocusedView
+
+        Dim L_ID As Int32 = SourceView.GetRowCellValue(SourceView.FocusedRowHandle, colRMZ_ID)
+        Dim l_DOC_NoviOpis As String = "D: " & SourceView.GetRowCellValue(SourceView.FocusedRowHandle, colRMZ_DOK) &
+                                        " " & SourceView.GetRowCellValue(SourceView.FocusedRowHandle, colRMZ_DATDOK) &
+                                        " (" & SourceView.GetRowCellValue(SourceView.FocusedRowHandle, colRMZ_PARTNER) & ")"
+        Dim L_Prefix As String = String.Empty
+        If L_ID <> 0 Then
+            modPomocneFunkcije.SetHourGlass(True)
+            ' The row id travels to the upload form and comes back as a string to
+            ' UploadIztempCallback.
+            frm = New DocManUploadTempForm() With {.NoviOpis = l_DOC_NoviOpis, .Vrsta = 2, .DocID = L_ID}
+            frm.SetDocCallback = New SetPartnerDelegat(AddressOf UploadIztempCallback)
+            frm.ShowDialog()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' zaID must convert to an integer, or CInt throws. The row is looked up in GVZag itself rather
+    ''' than the focused view, starting at row 0.
+    ''' </summary>
+    Friend Sub UploadIztempCallback(ByVal zaID As String, ByVal NoviDoc As String)
+        Dim SourceView1 As DevExpress.XtraGrid.Views.Base.ColumnView = GVZag
+
+        Dim RedniBroj As Int32 = SourceView1.LocateByValue(0, colRMZ_ID, CInt(zaID))
+        Dim imeDoc As String = System.IO.Path.GetExtension(NoviDoc)
+        ' A negative result means the row is not currently in the view, for example after a filter
+        ' or reload. In that case the flag and link are not updated here.
+        If RedniBroj >= 0 Then
+            Select Case imeDoc
+                Case ".doc", ".docx"
+                    SourceView1.SetRowCellValue(RedniBroj, colDOCFLAG, 6)
+                Case ".xls", ".xlsx"
+                    SourceView1.SetRowCellValue(RedniBroj, colDOCFLAG, 2)
+                Case ".pdf"
+                    SourceView1.SetRowCellValue(RedniBroj, colDOCFLAG, 4)
+                Case ".jpg", ".png"
+                    SourceView1.SetRowCellValue(RedniBroj, colDOCFLAG, 3)
+                Case ".zip", ".rar"
+                    SourceView1.SetRowCellValue(RedniBroj, colDOCFLAG, 7)
+                Case Else
+                    SourceView1.SetRowCellValue(RedniBroj, colDOCFLAG, 5)
+
+            End Select
+            SourceView1.SetRowCellValue(RedniBroj, colRMZ_DDC, NoviDoc)
+        End If
+    End Sub
 End Class
