@@ -1,8 +1,10 @@
 ' Stand-in cloud server: what it answers comes from what callers sent. DataSets and tables that an
 ' operation receives are kept per company under the operation's family (the name without its verb:
-' Obrazac1450_Snimi, _Load, _Grid and _Brisi are one family); reads give back what was kept, deletes
+' Obrazac1450_Snimi, _Load, _Grid and _Brisi are one family); reads give back what was kept, filtered
+' by the values they pass (a column of the same name, or an id against the first column), deletes
 ' remove it, and a save that returns an id gives the next free one.
 Imports System.IO
+Imports System.Reflection
 
 Public Enum VrstaOperacije
     Citanje
@@ -14,7 +16,7 @@ Public Class Store
 
     Private Shared ReadOnly Brisanja As String() = {"Obrisi", "Brisi", "Delete", "Remove", "Izbrisi"}
     Private Shared ReadOnly Snimanja As String() = {"Snimi", "Save", "Insert", "Update", "Izmjeni", "Dodaj", "Add", "Set", "Upisi", "Kreiraj", "Create", "Spremi"}
-    Private Shared ReadOnly Citanja As String() = {"Get", "Load", "Grid", "Lista", "Populate", "Popis", "Read", "Ucitaj", "Vrati", "Prikazi", "Show", "Daj", "Select"}
+    Private Shared ReadOnly Citanja As String() = {"Get", "Load", "Refresh", "Grid", "Lista", "Populate", "Popis", "Read", "Ucitaj", "Vrati", "Prikazi", "Show", "Daj", "Select"}
 
     ' company -> family -> kept data
     Private ReadOnly _podaci As New Dictionary(Of String, Dictionary(Of String, DataSet))(StringComparer.OrdinalIgnoreCase)
@@ -83,9 +85,11 @@ Public Class Store
         Dim firma = ulaz.Where(Function(p) p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) >= 0 AndAlso TypeOf p.Value Is String).Select(Function(p) CStr(p.Value)).FirstOrDefault()
         If firma Is Nothing Then firma = ""
         ' The values sent (not the ByRef ones, which come back): scalars filter a read or a delete, and a save of scalars alone keeps them.
-        Dim poslani = op.Params.Where(Function(p) Not p.IsByRef).Select(Function(p) p.Name).ToList()
-        Dim skalari = ulaz.Where(Function(p) poslani.Contains(p.Key) AndAlso p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) < 0 AndAlso p.Value IsNot Nothing AndAlso (TypeOf p.Value Is String OrElse p.Value.GetType().IsPrimitive OrElse TypeOf p.Value Is Decimal OrElse TypeOf p.Value Is Guid)).ToList()
-        Dim filteri = skalari.Where(Function(p) Not TypeOf p.Value Is Boolean AndAlso Not {"", "-1", "0"}.Contains(CStr(p.Value))).ToList()
+        Dim povratni = op.Params.Where(Function(p) p.IsByRef).Select(Function(p) p.Name).ToList()
+        Dim skalari = ulaz.Where(Function(p) Not povratni.Contains(p.Key) AndAlso p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) < 0 AndAlso p.Value IsNot Nothing AndAlso (TypeOf p.Value Is String OrElse p.Value.GetType().IsPrimitive OrElse TypeOf p.Value Is Decimal OrElse TypeOf p.Value Is Guid)).ToList()
+        Dim filteri = skalari.Where(Function(p) Not TypeOf p.Value Is Boolean AndAlso Not {"", "-1", "0"}.Contains(Convert.ToString(p.Value))).ToList()
+        ' A delete or a read of one record (Load, Get ...) takes an id that names no column as the key (first column).
+        Dim poKljucu = vrsta = VrstaOperacije.Brisanje OrElse {"Load", "Get", "Ucitaj", "Vrati", "Daj"}.Any(Function(g) op.Name.IndexOf(g, StringComparison.OrdinalIgnoreCase) >= 0)
         Dim izlaz As New Dictionary(Of String, Object)
         SyncLock _lock
             Dim id As Object = Nothing
@@ -101,7 +105,7 @@ Public Class Store
                     podaci.Add(red)
                 End If
             End If
-            If podaci.Count > 0 Then
+            If podaci.Count > 0 AndAlso vrsta <> VrstaOperacije.Brisanje Then
                 Dim kljuc = firma & "|" & porodica
                 Dim ds = Kept(firma, porodica, True)
                 Dim brojac = Math.Max(If(_brojaci.ContainsKey(kljuc), _brojaci(kljuc), 0), NajveciId(ds))
@@ -117,19 +121,35 @@ Public Class Store
                 Dim ds = Kept(firma, porodica, False)
                 If ds IsNot Nothing Then
                     For Each t As DataTable In ds.Tables
-                        For Each r In Odabrani(t, filteri, filteri.Count = 0)
+                        For Each r In Odabrani(t, filteri, Kljuc(ds, poKljucu), filteri.Count = 0 AndAlso podaci.Count = 0)
                             t.Rows.Remove(r)
+                        Next
+                    Next
+                    ' Rows sent to a delete name the kept rows of their table by key (first column).
+                    For Each v In podaci
+                        For Each ulazna In If(TypeOf v Is DataSet, CType(v, DataSet).Tables.Cast(Of DataTable)().ToArray(), {CType(v, DataTable)})
+                            Dim t = ds.Tables(ulazna.TableName)
+                            If t Is Nothing OrElse ulazna.Columns.Count = 0 Then Continue For
+                            Dim kljucevi = ulazna.Rows.Cast(Of DataRow)().Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) Convert.ToString(r(0))).ToList()
+                            For Each r In t.Rows.Cast(Of DataRow)().Where(Function(x) kljucevi.Contains(Convert.ToString(x(0)))).ToList()
+                                t.Rows.Remove(r)
+                            Next
                         Next
                     Next
                 End If
             End If
-            Dim pogled = NapraviPogled(Kept(firma, porodica, False), porodica, If(vrsta = VrstaOperacije.Citanje, filteri, New List(Of KeyValuePair(Of String, Object))))
+            Dim pogled = NapraviPogled(Kept(firma, porodica, False), porodica, If(vrsta = VrstaOperacije.Citanje, filteri, New List(Of KeyValuePair(Of String, Object))), Kljuc(Kept(firma, porodica, False), poKljucu))
             If op.ReturnType IsNot Nothing Then izlaz("") = Napravi(op.ReturnType, "Result", pogled, vrsta, id)
             For Each p In op.Params.Where(Function(x) x.IsByRef)
                 izlaz(p.Name) = Napravi(p.Type, p.Name, pogled, vrsta, id, ulaz(p.Name))
             Next
         End SyncLock
         Return izlaz
+    End Function
+
+    Private Shared Function Kljuc(ds As DataSet, poKljucu As Boolean) As String
+        If Not poKljucu OrElse ds Is Nothing OrElse ds.Tables.Count = 0 OrElse ds.Tables(0).Columns.Count = 0 Then Return Nothing
+        Return ds.Tables(0).Columns(0).ColumnName
     End Function
 
     Private Shared Function NajveciId(ds As DataSet) As Integer
@@ -172,16 +192,16 @@ Public Class Store
             Dim kljuc = r(0)
             If IsNumeric(ulaz.Columns(0).DataType) AndAlso (IsDBNull(kljuc) OrElse CLng(kljuc) <= 0) Then
                 brojac += 1
-                noviKljucevi(imeKljuca & "|" & CStr(If(IsDBNull(kljuc), "", kljuc))) = brojac
+                noviKljucevi(imeKljuca & "|" & Convert.ToString(kljuc)) = brojac
                 kljuc = brojac
             End If
-            Dim postojeci = If(IsDBNull(kljuc), Nothing, t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) CStr(x(0)) = CStr(kljuc)))
+            Dim postojeci = If(IsDBNull(kljuc), Nothing, t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x(0)) = Convert.ToString(kljuc)))
             Dim novi = If(postojeci, t.NewRow())
             For Each c As DataColumn In ulaz.Columns
                 If Not t.Columns.Contains(c.ColumnName) Then Continue For
                 Dim v = r(c)
                 Dim nov As Object = Nothing
-                If c.Ordinal > 0 AndAlso noviKljucevi.TryGetValue(c.ColumnName & "|" & CStr(If(IsDBNull(v), "", v)), nov) Then v = nov
+                If c.Ordinal > 0 AndAlso noviKljucevi.TryGetValue(c.ColumnName & "|" & Convert.ToString(v), nov) Then v = nov
                 novi(c.ColumnName) = v
             Next
             novi(0) = kljuc
@@ -192,27 +212,27 @@ Public Class Store
         Return prvi
     End Function
 
-    ''' <summary>The rows that the filters name: a filter matches the column of its name, or else, for an id (a name ending in ID), the first column.</summary>
-    Private Shared Function Odabrani(t As DataTable, filteri As List(Of KeyValuePair(Of String, Object)), svi As Boolean) As List(Of DataRow)
+    ''' <summary>The rows that the filters name: a filter matches the column of its name, or else an id (a name ending in ID) matches the key column (the first column of the family's first table), where given.</summary>
+    Private Shared Function Odabrani(t As DataTable, filteri As List(Of KeyValuePair(Of String, Object)), kljuc As String, svi As Boolean) As List(Of DataRow)
         Dim vazeci As New List(Of KeyValuePair(Of String, Object))
         For Each f In filteri
             If t.Columns.Contains(f.Key) Then
                 vazeci.Add(f)
-            ElseIf f.Key.EndsWith("ID", StringComparison.OrdinalIgnoreCase) AndAlso t.Columns.Count > 0 Then
-                vazeci.Add(New KeyValuePair(Of String, Object)(t.Columns(0).ColumnName, f.Value))
+            ElseIf kljuc IsNot Nothing AndAlso f.Key.EndsWith("ID", StringComparison.OrdinalIgnoreCase) AndAlso t.Columns.Contains(kljuc) Then
+                vazeci.Add(New KeyValuePair(Of String, Object)(kljuc, f.Value))
             End If
         Next
         If vazeci.Count = 0 Then Return If(svi, t.Rows.Cast(Of DataRow)().ToList(), New List(Of DataRow))
-        Return t.Rows.Cast(Of DataRow)().Where(Function(r) vazeci.All(Function(f) String.Equals(CStr(If(IsDBNull(r(f.Key)), "", r(f.Key))), CStr(f.Value), StringComparison.OrdinalIgnoreCase))).ToList()
+        Return t.Rows.Cast(Of DataRow)().Where(Function(r) vazeci.All(Function(f) String.Equals(Convert.ToString(r(f.Key)), Convert.ToString(f.Value), StringComparison.OrdinalIgnoreCase))).ToList()
     End Function
 
     ''' <summary>A copy of the kept data with the rows that the read's filters name; at least one table, since callers index Tables(0).</summary>
-    Private Shared Function NapraviPogled(ds As DataSet, porodica As String, filteri As List(Of KeyValuePair(Of String, Object))) As DataSet
+    Private Shared Function NapraviPogled(ds As DataSet, porodica As String, filteri As List(Of KeyValuePair(Of String, Object)), kljuc As String) As DataSet
         Dim kopija As New DataSet(If(ds Is Nothing, porodica, ds.DataSetName))
         If ds IsNot Nothing Then
             For Each t As DataTable In ds.Tables
                 Dim nova = t.Clone()
-                For Each r In Odabrani(t, filteri, True)
+                For Each r In Odabrani(t, filteri, kljuc, True)
                     nova.ImportRow(r)
                 Next
                 kopija.Tables.Add(nova)
@@ -225,7 +245,7 @@ Public Class Store
     Private Function Napravi(t As Type, ime As String, pogled As DataSet, vrsta As VrstaOperacije, id As Object, Optional poslano As Object = Nothing) As Object
         If t Is GetType(String) Then
             ' ByRef messages stay empty on success; other ByRef strings keep what the caller sent.
-            If ime = "Result" OrElse ime.IndexOf("mess", StringComparison.OrdinalIgnoreCase) >= 0 OrElse ime.IndexOf("msg", StringComparison.OrdinalIgnoreCase) >= 0 OrElse ime.IndexOf("poruk", StringComparison.OrdinalIgnoreCase) >= 0 OrElse ime.IndexOf("gresk", StringComparison.OrdinalIgnoreCase) >= 0 OrElse ime.IndexOf("err", StringComparison.OrdinalIgnoreCase) >= 0 Then Return ""
+            If ime.EndsWith("Result") OrElse ime.IndexOf("odgovor", StringComparison.OrdinalIgnoreCase) >= 0 OrElse ime.IndexOf("mess", StringComparison.OrdinalIgnoreCase) >= 0 OrElse ime.IndexOf("msg", StringComparison.OrdinalIgnoreCase) >= 0 OrElse ime.IndexOf("poruk", StringComparison.OrdinalIgnoreCase) >= 0 OrElse ime.IndexOf("gresk", StringComparison.OrdinalIgnoreCase) >= 0 OrElse ime.IndexOf("err", StringComparison.OrdinalIgnoreCase) >= 0 Then Return ""
             Return If(poslano, "")
         End If
         If t Is GetType(DataSet) OrElse t.IsSubclassOf(GetType(DataSet)) Then
@@ -253,8 +273,15 @@ Public Class Store
             Return o
         End If
         If t.IsValueType Then Return Activator.CreateInstance(t)
-        If t.GetConstructor(Type.EmptyTypes) IsNot Nothing Then Return Activator.CreateInstance(t)
-        Return Nothing
+        If t.GetConstructor(Type.EmptyTypes) Is Nothing Then Return Nothing
+        Dim objekat = Activator.CreateInstance(t)
+        If t.GetCustomAttribute(Of Runtime.Serialization.DataContractAttribute)() IsNot Nothing Then
+            ' A data contract body (e.g. XResponseBody): its DataSets, tables, bytes and strings as the operation's own.
+            For Each f In t.GetFields(BindingFlags.Public Or BindingFlags.Instance).Where(Function(x) {GetType(DataSet), GetType(DataTable), GetType(Byte()), GetType(String)}.Contains(x.FieldType))
+                f.SetValue(objekat, Napravi(f.FieldType, f.Name, pogled, vrsta, id))
+            Next
+        End If
+        Return objekat
     End Function
 
 End Class

@@ -4,17 +4,14 @@ Imports DevExpress.Utils
 Namespace DevExpress.XtraTab
 
     Public Enum TabButtonShowMode
-        [Default]
         [Always]
     End Enum
 
     Public Enum TabHeaderLocation
-        [Top]
         [Left]
     End Enum
 
     Public Enum TabOrientation
-        [Default]
         [Horizontal]
     End Enum
 
@@ -27,7 +24,7 @@ Namespace DevExpress.XtraTab
         End Sub
 
         Public ReadOnly Property Page As XtraTabPage
-        Public ReadOnly Property PrevPage As XtraTabPage
+        Friend ReadOnly PrevPage As XtraTabPage
     End Class
 
     Public Delegate Sub TabPageChangedEventHandler(sender As Object, e As TabPageChangedEventArgs)
