@@ -574,4 +574,9 @@ Partial Public Class ObracunPlataForm
             GCSta.DataSource = Nothing
         End If
     End Sub
+
+    Private Sub btnotkaziImportXML_Click(sender As Object, e As EventArgs) Handles btnotkaziImportXML.Click
+        ' Like the screen's other service panels, cancelling closes the panel.
+        LockSERVISWindow(0)
+    End Sub
 End Class
