@@ -663,7 +663,8 @@ Partial Public Class FaktureForm
     End Sub
 
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
-        Printaj()
+        ' No output letter: Printaj opens the print form for the focused document.
+        Printaj(False, False, "")
     End Sub
 
     Private Sub cm_KontrolaRaspolozivosti_Click(sender As Object, e As EventArgs) Handles cm_KontrolaRaspolozivosti.Click

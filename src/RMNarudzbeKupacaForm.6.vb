@@ -489,7 +489,7 @@ Partial Public Class RMNarudzbeKupacaForm
         End If
         PopulateGridZaglavljaSinhrono()
         If GVZag.RowCount > 0 Then
-            PopulateGridStavke(GVZag.GetFocusedRowCellValue(colRMZ_ID), GVZag.GetFocusedRowCellValue(colRMZ_OTAC_ID))
+            PopulateGridStavke(GVZag.GetFocusedRowCellValue(colRMZ_ID))
         Else
             GCSta.DataSource = Nothing
             ButtonsEnabled()
