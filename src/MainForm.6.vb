@@ -501,9 +501,6 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    ''' <summary>
-    ''' This handler has no Handles clause, so it runs only if attached with AddHandler.
-    ''' </summary>
     Private Sub gkElektroKUFKIF_ItemClick(sender As Object, e As ItemClickEventArgs) Handles gkElektroKUFKIF.ItemClick
         If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
@@ -716,10 +713,6 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    ''' <summary>
-    ''' This handler and the two after it have no Handles clause, so each runs only if attached with
-    ''' AddHandler.
-    ''' </summary>
     Private Sub btnFUServisStronoAvansneFakture_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnFUServisStronoAvansneFakture.ItemClick
         If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim myform As New ALServisStornoAvansneFakture

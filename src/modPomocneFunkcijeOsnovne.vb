@@ -419,9 +419,18 @@ Partial Module modPomocneFunkcije
     End Function
 
     ''' <summary>
-    ''' AES (kljuc i IV iz SHA-256 kljuca), rezultat u Base64. Bez kljuca koristi gRegName.
+    ''' AES (kljuc i IV iz SHA-256 kljuca), rezultat u Base64. Bez kljuca koristi gRegName. Prazan
+    ''' kljuc (String.Empty) dobija novi kljuc od 8 znakova, koji pozivalac stavlja ispred teksta.
     ''' </summary>
-    Friend Function EncryptString(ByVal Tekst As String, Optional ByVal Kljuc As String = "") As String
+    Friend Function EncryptString(ByVal Tekst As String, Optional ByRef Kljuc As String = Nothing) As String
+        If Kljuc IsNot Nothing AndAlso Kljuc.Length = 0 Then
+            Dim znakovi = "ABCDEFGHJKLMNPQRSTUVWXYZabcdefghijkmnopqrstuvwxyz23456789"
+            Dim bajtovi(7) As Byte
+            Using rng As RandomNumberGenerator = RandomNumberGenerator.Create()
+                rng.GetBytes(bajtovi)
+            End Using
+            Kljuc = New String(bajtovi.Select(Function(b) znakovi(b Mod znakovi.Length)).ToArray())
+        End If
         Using aes As Aes = Aes.Create()
             aes.Key = KljucKriptovanja(Kljuc, 32)
             aes.IV = KljucKriptovanja(StrReverse(NullToPrazno(If(String.IsNullOrEmpty(Kljuc), gRegName, Kljuc))), 16)

@@ -75,11 +75,16 @@ Public Class SignIn
                     Dim ds As New DataSet()
                     ds.Tables.Add(Prijavljeni(u("zaFirmu")).Copy())
                     izlaz("") = ds
+                Case "EMI_DaliFirmaImaEMILicencu"
+                    ' A licence question: refused like the licence server's.
+                    izlaz("") = Odbij(op.ReturnType)
                 Case "ObrisiStareKorisnike"
                     ' The user names come joined with "|" and encrypted by the program's EncryptString.
                     If _desifriraj Is Nothing Then Throw New InvalidOperationException("modPomocneFunkcije.DecryptString is not in the program's build")
                     Dim masine = Prijavljeni(u("FirmaID"))
-                    Dim imena = CStr(_desifriraj.Invoke(Nothing, {u("xKorisnici"), ""})).Split("|"c)
+                    ' Its first 8 characters are the key that EncryptString made.
+                    Dim poslano = u("xKorisnici")
+                    Dim imena = CStr(_desifriraj.Invoke(Nothing, {poslano.Substring(8), poslano.Substring(0, 8)})).Split("|"c)
                     For Each r In masine.Rows.Cast(Of DataRow)().Where(Function(x) imena.Contains(CStr(x("UserName")), StringComparer.OrdinalIgnoreCase)).ToList()
                         masine.Rows.Remove(r)
                     Next
@@ -137,7 +142,7 @@ Public Class SignIn
             ds.Tables.Add(t)
         Next
         Dim u = ds.Tables("User").Rows(0)
-        If _sifriraj IsNot Nothing Then u("US_PASSWORD") = _sifriraj.Invoke(Nothing, {CStr(u("US_PASSWORD")), ""})
+        If _sifriraj IsNot Nothing Then u("US_PASSWORD") = _sifriraj.Invoke(Nothing, {CStr(u("US_PASSWORD")), Nothing})
         Return ds
     End Function
 
