@@ -418,7 +418,7 @@ Partial Public Class PartneriForm
     End Sub
 
 
-    Private Sub cmdDoc_Opening(sender As Object, e As System.ComponentModel.CancelEventArgs)
+    Private Sub cmdDoc_Opening(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles cmdDoc.Opening
         Dim View As DevExpress.XtraGrid.Views.Base.ColumnView = GCC.FocusedView
         Dim RowHnd = View.FocusedRowHandle
         Dim IDPartnerKase As Integer = NullToInt32(View.GetRowCellValue(RowHnd, colP_PLUKASE))
@@ -485,5 +485,17 @@ Partial Public Class PartneriForm
             Pomozna.SetPartnerCallBack = AddressOf ZamjenaSifreCallBack
             Pomozna.ShowDialog()
         End Using
+    End Sub
+
+    Private Sub PrintableComponent1_CreateReportHeaderArea(sender As Object, e As DevExpress.XtraPrinting.CreateAreaEventArgs) _
+        Handles PrintableComponent1.CreateReportHeaderArea
+        ' The screen title is centred in a box half the page wide; the firm name sits top left.
+        Dim textH As DevExpress.XtraPrinting.TextBrick = e.Graph.DrawString(Me.Text, Color.Navy, New RectangleF(e.Graph.ClientPageSize.Width \ 4 + 40, 0, e.Graph.ClientPageSize.Width \ 2, 40), DevExpress.XtraPrinting.BorderSide.None)
+        textH.Font = New Font("Tahoma", 14, FontStyle.Bold)
+        textH.StringFormat = New DevExpress.XtraPrinting.BrickStringFormat(StringAlignment.Center)
+        
+        Dim textF As DevExpress.XtraPrinting.TextBrick = e.Graph.DrawString(GetFirma.FirmaIme, Color.Black, New RectangleF(0, 0, 150, 25), DevExpress.XtraPrinting.BorderSide.None)
+        textF.Font = New Font("Tahoma", 8.25, FontStyle.Regular)
+        textF.StringFormat = New DevExpress.XtraPrinting.BrickStringFormat(StringAlignment.Near)
     End Sub
 End Class

@@ -732,7 +732,7 @@ Partial Public Class TouchPOSForm
         presretniEnterKartice = False
     End Sub
 
-    Private Sub btnNazadKonobar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnNazadKonobar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNazadKonobar.Click
         If presretniEnterKartice = True Then
             Exit Sub
         End If
@@ -817,5 +817,9 @@ Partial Public Class TouchPOSForm
             rk.Close()
 
         End If
+    End Sub
+
+    Private Sub btnIzlaz_Click(sender As Object, e As EventArgs) Handles btnIzlaz.Click
+        Me.Close()
     End Sub
 End Class
