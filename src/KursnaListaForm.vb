@@ -69,7 +69,12 @@ Public Class KursnaListaForm
         Dim red As DataRow
         If isNovi Then
             red = classKursnaLista.cacheKursnaLista.NewRow
-            red("KL_ID") = -1
+            ' A temporary negative KL_ID, unique in the cache, until the service gives the real one.
+            Dim najmanji As Integer = 0
+            For Each r As DataRow In classKursnaLista.cacheKursnaLista.Rows
+                If r.RowState <> DataRowState.Deleted Then najmanji = Math.Min(najmanji, CInt(NullToNula(r("KL_ID"))))
+            Next
+            red("KL_ID") = najmanji - 1
         Else
             red = GView.GetFocusedDataRow
             If red Is Nothing Then Return False
