@@ -10334,6 +10334,82 @@ Partial Public Class RMIzvjestaji
             Me.columnP_SAMORBR4 = MyBase.Columns("P_SAMORBR4")
             Me.columnP_SAMOKOL4 = MyBase.Columns("P_SAMOKOL4")
         End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnC_NAZIVTARIFE = New Global.System.Data.DataColumn("C_NAZIVTARIFE", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnC_NAZIVTARIFE)
+            Me.columnC_TARIFA = New Global.System.Data.DataColumn("C_TARIFA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnC_TARIFA)
+            Me.columnC_NAIMENOVANJE = New Global.System.Data.DataColumn("C_NAIMENOVANJE", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnC_NAIMENOVANJE)
+            Me.columnR_EX = New Global.System.Data.DataColumn("R_EX", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnR_EX)
+            Me.columnD_JM = New Global.System.Data.DataColumn("D_JM", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD_JM)
+            Me.columnD_ULAZ = New Global.System.Data.DataColumn("D_ULAZ", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD_ULAZ)
+            Me.columnD_CIJENA = New Global.System.Data.DataColumn("D_CIJENA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD_CIJENA)
+            Me.columnD_IZLAZ = New Global.System.Data.DataColumn("D_IZLAZ", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD_IZLAZ)
+            Me.columnR_NAZIV = New Global.System.Data.DataColumn("R_NAZIV", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnR_NAZIV)
+            Me.columnD_VRIJEDNOST = New Global.System.Data.DataColumn("D_VRIJEDNOST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD_VRIJEDNOST)
+            Me.columnK_RMZ_DOK = New Global.System.Data.DataColumn("K_RMZ_DOK", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnK_RMZ_DOK)
+            Me.columnK_RMZ_DATDOK = New Global.System.Data.DataColumn("K_RMZ_DATDOK", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnK_RMZ_DATDOK)
+            Me.columnK_RMZ_PRIMALAC = New Global.System.Data.DataColumn("K_RMZ_PRIMALAC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnK_RMZ_PRIMALAC)
+            Me.columnK_RMZ_DOKPRATECI = New Global.System.Data.DataColumn("K_RMZ_DOKPRATECI", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnK_RMZ_DOKPRATECI)
+            Me.columnK_RMZ_DATDOKPRATECI = New Global.System.Data.DataColumn("K_RMZ_DATDOKPRATECI", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnK_RMZ_DATDOKPRATECI)
+            Me.columnF_RMZ_PARTNER = New Global.System.Data.DataColumn("F_RMZ_PARTNER", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnF_RMZ_PARTNER)
+            Me.columnUG_BROJUGOVORA = New Global.System.Data.DataColumn("UG_BROJUGOVORA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUG_BROJUGOVORA)
+            Me.columnUG_DATUMUGOVORA = New Global.System.Data.DataColumn("UG_DATUMUGOVORA", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUG_DATUMUGOVORA)
+            Me.columnUG_NAPOMENA = New Global.System.Data.DataColumn("UG_NAPOMENA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUG_NAPOMENA)
+            Me.columnUG_NASLOV = New Global.System.Data.DataColumn("UG_NASLOV", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUG_NASLOV)
+            Me.columnUG_TOTALVRIJEDNOST = New Global.System.Data.DataColumn("UG_TOTALVRIJEDNOST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUG_TOTALVRIJEDNOST)
+            Me.columnR_EXGRUPA = New Global.System.Data.DataColumn("R_EXGRUPA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnR_EXGRUPA)
+            Me.columnC_NAIMENOVANJEINT = New Global.System.Data.DataColumn("C_NAIMENOVANJEINT", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnC_NAIMENOVANJEINT)
+            Me.columnUG_ZAVRSETKA = New Global.System.Data.DataColumn("UG_ZAVRSETKA", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUG_ZAVRSETKA)
+            Me.columnP_SAMOUCD = New Global.System.Data.DataColumn("P_SAMOUCD", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnP_SAMOUCD)
+            Me.columnP_SAMORBR = New Global.System.Data.DataColumn("P_SAMORBR", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnP_SAMORBR)
+            Me.columnP_SAMOKOL = New Global.System.Data.DataColumn("P_SAMOKOL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnP_SAMOKOL)
+            Me.columnP_SAMOUCD2 = New Global.System.Data.DataColumn("P_SAMOUCD2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnP_SAMOUCD2)
+            Me.columnP_SAMORBR2 = New Global.System.Data.DataColumn("P_SAMORBR2", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnP_SAMORBR2)
+            Me.columnP_SAMOKOL2 = New Global.System.Data.DataColumn("P_SAMOKOL2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnP_SAMOKOL2)
+            Me.columnP_SAMOUCD3 = New Global.System.Data.DataColumn("P_SAMOUCD3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnP_SAMOUCD3)
+            Me.columnP_SAMORBR3 = New Global.System.Data.DataColumn("P_SAMORBR3", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnP_SAMORBR3)
+            Me.columnP_SAMOKOL3 = New Global.System.Data.DataColumn("P_SAMOKOL3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnP_SAMOKOL3)
+            Me.columnP_SAMOUCD4 = New Global.System.Data.DataColumn("P_SAMOUCD4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnP_SAMOUCD4)
+            Me.columnP_SAMORBR4 = New Global.System.Data.DataColumn("P_SAMORBR4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnP_SAMORBR4)
+            Me.columnP_SAMOKOL4 = New Global.System.Data.DataColumn("P_SAMOKOL4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnP_SAMOKOL4)
+        End Sub
     End Class
 
     Public Delegate Sub RazduzniListRowChangeEventHandler(ByVal sender As Object, ByVal e As RazduzniListRowChangeEvent)
@@ -10680,10 +10756,10 @@ Partial Public Class RMIzvjestaji
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property P_SAMORBR4() As Integer
+        Public Property P_SAMORBR4() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRazduzniList.P_SAMORBR4Column),Integer)
+                    Return CType(Me(Me.tableRazduzniList.P_SAMORBR4Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'P_SAMORBR4' in table 'RazduzniList' is DBNull.", e)
                 End Try
@@ -10704,10 +10780,10 @@ Partial Public Class RMIzvjestaji
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property P_SAMOKOL4() As Decimal
+        Public Property P_SAMOKOL4() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRazduzniList.P_SAMOKOL4Column),Decimal)
+                    Return CType(Me(Me.tableRazduzniList.P_SAMOKOL4Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'P_SAMOKOL4' in table 'RazduzniList' is DBNull.", e)
                 End Try

@@ -7,7 +7,7 @@ Imports System.Threading
 ''' CloudRefreshByte, the look-ups built from them, the CloudArtikli service calls, and one
 ''' article read from the cache (New classArtikal(sifra)).
 ''' </summary>
-Public Class classArtikal
+Partial Public Class classArtikal
     Implements IDisposable
 
     Public Shared cacheArtikli As New DataTable, cacheArtikli_Constructed As Boolean = False, cacheArtikli_Datum As Date, cacheArtikli_Tip As Integer = 0, cacheArtikli_Nacin As Int16 = 0
