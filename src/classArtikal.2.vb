@@ -32,6 +32,24 @@ Partial Public Class classArtikal
         Return dt
     End Function
 
+    ''' <summary>The articles for the stock-card query: ART_SIFRA, ART_NAZIV, AGP_NAZIV (the group) and ART_POS_PLUKASE.</summary>
+    Friend Shared Function PopulateArtikalaGridZaKartice_LINQ() As DataTable
+        Dim dt As New DataTable("Artikli")
+        dt.Columns.Add("ART_SIFRA", GetType(String))
+        dt.Columns.Add("ART_NAZIV", GetType(String))
+        dt.Columns.Add("AGP_NAZIV", GetType(String))
+        dt.Columns.Add("ART_POS_PLUKASE", GetType(String))
+        Dim dv As New DataView(cacheArtikli)
+        dv.Sort = "ART_SIFRA"
+        For Each a As DataRowView In dv
+            Dim grupa As DataRow = Nothing
+            If Not IsDBNull(a("ART_GRUPA")) Then grupa = classArtikliKategorije.cacheGrupeArtikala.Rows.Find(a("ART_GRUPA"))
+            dt.Rows.Add(a("ART_SIFRA"), a("ART_NAZIV"), If(grupa Is Nothing, DBNull.Value, grupa("AGP_NAZIV")), a("ART_POS_PLUKASE"))
+        Next
+        dv.Dispose()
+        Return dt
+    End Function
+
     ''' <summary>Fills the MRU box with the trade names the articles use, each once.</summary>
     Friend Shared Sub PopulateMRUBrend(ByVal mru As DevExpress.XtraEditors.MRUEdit)
         mru.Properties.Items.Clear()
