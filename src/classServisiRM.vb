@@ -829,6 +829,244 @@ Public Class classServisiRM
 
 #End Region
 
+#Region " Kalkulacije, radni nalozi, normativi "
+
+    Private Shared Function RM5() As CloudRM5.CloudRM5Client
+        Dim client As New CloudRM5.CloudRM5Client
+        client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        client.ClientCredentials.UserName.Password = gAutoLoginPassword
+        client.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRM5"))
+        Return client
+    End Function
+
+    Private Shared Function Servisi7() As CloudRMServisi7.CloudRMServisi7Client
+        Dim client As New CloudRMServisi7.CloudRMServisi7Client
+        client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        client.ClientCredentials.UserName.Password = gAutoLoginPassword
+        client.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRMServisi7"))
+        Return client
+    End Function
+
+    ''' <summary>The scrap document of a work order (and its parent); the service's answer.</summary>
+    Friend Shared Function RadniNalozi_GenerisanjeSkarta(ByVal ZagID As Integer, ByVal OtacZagID As Integer) As String
+        Dim client As CloudRMServisi2.CloudRMServisi2Client = Servisi2()
+        Try
+            RadniNalozi_GenerisanjeSkarta = client.RadniNalozi_GenerisanjeSkarta(gFirmaGUID, ZagID, OtacZagID)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>The scrap of a calculation moved into other documents of the warehouse.</summary>
+    Friend Shared Function Kalkulacije_GenerisanjeSkarta_u_OstaleDokumente(ByVal IzKalkID As Integer, ByVal NaSkladistu As Short, ByVal VS As Short) As String
+        Dim client As CloudRMServisi2.CloudRMServisi2Client = Servisi2()
+        Try
+            Kalkulacije_GenerisanjeSkarta_u_OstaleDokumente = client.Kalkulacije_GenerisanjeSkarta_u_OstaleDokumente(gFirmaGUID, IzKalkID, NaSkladistu, VS)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>New calculations of the document split by customs tariff into the receiving warehouse.</summary>
+    Friend Shared Function Kalkulacije_KreiranjePoCarinskimTarifama(ByVal ZagID As Integer, ByVal VS As Short, ByVal VD As Short, ByVal DolaznoSkladiste As Short) As String
+        Dim client As CloudRMServisi4.CloudRMServisi4Client = Servisi4()
+        Try
+            Kalkulacije_KreiranjePoCarinskimTarifama = client.Kalkulacije_KreiranjePoCarinskimTarifama(gFirmaGUID, ZagID, VS, VD, DolaznoSkladiste)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>Refreshes the articles of an auxiliary document from the table; empty when done.</summary>
+    Friend Shared Function PomDok_OsvjezavanjeArtikala(ByVal Artikli As DataTable) As String
+        Dim client As CloudRMServisi3.CloudRMServisi3Client = Servisi3()
+        Try
+            Dim oldID As Integer = 0, newID As Integer = 0
+            PomDok_OsvjezavanjeArtikala = client.PomDok_OsvjezavanjeArtikala(gFirmaGUID, False, Artikli, oldID, newID)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>A work order with its lines (the service's data set).</summary>
+    Friend Shared Function LoadZagRN(ByVal ZagID As Integer) As DataSet
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Dim ds As New DataSet
+        Try
+            Poruka(client.LoadZagRN(gFirmaGUID, ZagID, ds))
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-LoadZagRN", ex.ToString)
+            Return New DataSet
+        End Try
+        If ds Is Nothing Then ds = New DataSet
+        Return ds
+    End Function
+
+    Friend Shared Function LoadZagNormativi(ByVal ZagID As Integer) As DataTable
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            Dim sOdgovor As String = String.Empty
+            LoadZagNormativi = client.LoadZagNormativi(gFirmaGUID, ZagID, sOdgovor)
+            client.Close()
+            Poruka(sOdgovor)
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-LoadZagNormativi", ex.ToString)
+            Return New DataTable
+        End Try
+    End Function
+
+    Friend Shared Function LoadStaNormativi(ByVal StaID As Integer) As DataTable
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            Dim sOdgovor As String = String.Empty
+            LoadStaNormativi = client.LoadStaNormativi(gFirmaGUID, StaID, sOdgovor)
+            client.Close()
+            Poruka(sOdgovor)
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-LoadStaNormativi", ex.ToString)
+            Return New DataTable
+        End Try
+    End Function
+
+    ''' <summary>Deletes a norm with its lines; the service's answer is shown.</summary>
+    Friend Shared Function DeleteZagNorm(ByVal ZagID As Integer) As String
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            DeleteZagNorm = Poruka(client.DeleteZagNorm(gFirmaGUID, ZagID))
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-DeleteZagNorm", ex.ToString)
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>The prices of a document's lines against the price list, for the price check.</summary>
+    Friend Shared Function KontrolaCijena_PopulateGrid(ByVal ZagID As Integer) As DataTable
+        Dim client As CloudRM.CloudRMClient = RM()
+        Try
+            Dim sErr As String = String.Empty
+            Dim ds As DataSet = client.KontrolaCijena_PopulateGrid(gFirmaGUID, ZagID, sErr)
+            client.Close()
+            Poruka(sErr)
+            If ds Is Nothing OrElse ds.Tables.Count = 0 Then Return New DataTable("Stavke")
+            Return ds.Tables(0)
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-KontrolaCijena_PopulateGrid", ex.ToString)
+            Return New DataTable("Stavke")
+        End Try
+    End Function
+
+    ''' <summary>The same for an invoice.</summary>
+    Friend Shared Function KontrolaCijena_PopulateGrid_ZaFakture(ByVal ZagID As Integer) As DataTable
+        Dim client As CloudRMServisi2.CloudRMServisi2Client = Servisi2()
+        Try
+            Dim sErr As String = String.Empty
+            Dim ds As DataSet = client.KontrolaCijena_PopulateGrid_ZaFakture(gFirmaGUID, ZagID, sErr)
+            client.Close()
+            Poruka(sErr)
+            If ds Is Nothing OrElse ds.Tables.Count = 0 Then Return New DataTable("Stavke")
+            Return ds.Tables(0)
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-KontrolaCijena_PopulateGrid_ZaFakture", ex.ToString)
+            Return New DataTable("Stavke")
+        End Try
+    End Function
+
+    ''' <summary>Lines of a calculation from a supplier's text file (Zalrario format); the answer.</summary>
+    Friend Shared Function ImportKalkulacija_Zalrario(ByVal ZagID As Integer, ByVal Tekst As String, ByVal isZalrario As Boolean, ByVal Sklad As Short, ByVal VS As Short, ByVal mGNC As Short, ByVal mGZ As Short) As String
+        Dim client As CloudRM5.CloudRM5Client = RM5()
+        Try
+            ImportKalkulacija_Zalrario = client.ImportKalkulacija_Zalrario(gFirmaGUID, ZagID, Tekst, Sklad, VS, mGNC, mGZ)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+    Friend Shared Function ImportKalkulacija_Yamamay(ByVal ZagID As Integer, ByVal Tekst As String, ByVal Sklad As Short, ByVal VS As Short, ByVal mGNC As Short, ByVal mGZ As Short) As String
+        Dim client As CloudRM5.CloudRM5Client = RM5()
+        Try
+            ImportKalkulacija_Yamamay = client.ImportKalkulacija_Yamamay(gFirmaGUID, ZagID, Tekst, Sklad, VS, mGNC, mGZ)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+    Friend Shared Function ImportKalkulacija_TekDok(ByVal ZagID As Integer, ByVal Tekst As String, ByVal Sklad As Short, ByVal VS As Short, ByVal mGNC As Short, ByVal mGZ As Short,
+                                                   ByVal ProizvID As String, ByVal Datum As Date, ByVal Valuta As String) As String
+        Dim client As CloudRM5.CloudRM5Client = RM5()
+        Try
+            ImportKalkulacija_TekDok = client.ImportKalkulacija_TekDok(gFirmaGUID, ZagID, Tekst, Sklad, VS, mGNC, mGZ, ProizvID, Datum, Valuta)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>Lines of a calculation from another firm's invoice (its data set).</summary>
+    Friend Shared Function ImportKalkulacija_CloudFaktura(ByVal ZagID As Integer, ByVal DS As DataSet, ByVal Sklad As Short, ByVal VS As Short, ByVal mGNC As Short, ByVal mGZ As Short) As String
+        Dim client As CloudRMServisi7.CloudRMServisi7Client = Servisi7()
+        Try
+            ImportKalkulacija_CloudFaktura = client.ImportKalkulacija_CloudFaktura(gFirmaGUID, ZagID, DS, Sklad, VS, mGNC, mGZ)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>Settles a hotel invoice against the customer's account; the answer is shown.</summary>
+    Friend Shared Function Fakture_RazduziHotel(ByVal FazID As Integer, ByVal KontoPartnera As String) As String
+        Dim client As CloudRMServisi3.CloudRMServisi3Client = Servisi3()
+        Try
+            Fakture_RazduziHotel = Poruka(client.Fakture_RazduziHotel(gFirmaGUID, FazID, KontoPartnera))
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-Fakture_RazduziHotel", ex.ToString)
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' An invoice (new for FazID 0) from the listed vehicle work orders; its id, 0 on failure, and
+    ''' the service's message in Poruka.
+    ''' </summary>
+    Friend Shared Function Fakture_IzRadnihNalogaVozila(ByVal NizRN As String, ByVal Kupac As String, ByVal FazID As Integer, ByVal Datum As Date, ByVal NacinPlacanja As Short,
+                                                        ByVal ObrJed As String, ByVal DPO As Date, ByVal Valuta As String, ByVal SpojiKolicine As Boolean, ByVal VS As Short,
+                                                        ByRef Poruka As String) As Integer
+        Dim client As CloudRM.CloudRMClient = RM()
+        Try
+            Fakture_IzRadnihNalogaVozila = client.Fakture_IzRadnihNalogaVozila(gFirmaGUID, NizRN, Kupac, FazID, Datum, NacinPlacanja, ObrJed, DPO, Valuta, SpojiKolicine, GetUser.UserID, VS, Poruka)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Poruka = ex.Message
+            Return 0
+        End Try
+    End Function
+
+#End Region
+
 #Region " Zbirne narudzbe "
 
     ''' <summary>
