@@ -1067,6 +1067,89 @@ Public Class classServisiRM
 
 #End Region
 
+#Region " Prijenosnice i rascjepi "
+
+    ''' <summary>
+    ''' The lines a transfer (ZagID, its receiving document OtacID) gets from one of the transfer
+    ''' services; the delivery kind goes as the service's price method. Napomene gets the service's
+    ''' notes, "GREŠKA: ..." when it failed.
+    ''' </summary>
+    Private Shared Sub PrijenosnicaServis(ByVal Servis As String, ByVal ZagID As Integer, ByVal OtacID As Integer, ByVal Sklad1 As Integer, ByVal Sklad2 As Integer,
+                                          ByVal VS1 As Short, ByVal VS2 As Short, ByVal Datum As Date, ByVal NacinCijena As Short, ByVal Polazno As DataTable,
+                                          ByVal NastaloOdZag As Integer, ByRef Napomene As String)
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            Dim odgovor As Integer = 0
+            Select Case Servis
+                Case "DonosNedostajucih"
+                    Napomene = client.Prijenosnice_DonosNedostajucihKolicina(gFirmaGUID, ZagID, OtacID, CShort(Sklad1), CShort(Sklad2), VS1, VS2, Datum, gNC, gK, gZ, NacinCijena, gLanguage, Polazno, NastaloOdZag, odgovor)
+                Case "PraznjenjePolaznog"
+                    Napomene = client.Prijenosnice_PraznjenjePolaznogSkladista(gFirmaGUID, ZagID, OtacID, CShort(Sklad1), CShort(Sklad2), VS1, VS2, Datum, gNC, gK, gZ, NacinCijena, gLanguage, Polazno, NastaloOdZag, odgovor)
+                Case "OdKalkulacije"
+                    Napomene = client.Prijenosnice_PravljenjeOdKalkulacije(gFirmaGUID, ZagID, OtacID, CShort(Sklad1), CShort(Sklad2), VS1, VS2, Datum, gNC, gK, gZ, NacinCijena, gLanguage, Polazno, NastaloOdZag, odgovor)
+                Case "OdInventure"
+                    Napomene = client.Prijenosnice_PravljenjeOdInventure(gFirmaGUID, ZagID, OtacID, CShort(Sklad1), CShort(Sklad2), VS1, VS2, Datum, gNC, gK, gZ, NacinCijena, gLanguage, Polazno, NastaloOdZag, odgovor)
+            End Select
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Napomene = "GREŠKA: " & ex.Message
+        End Try
+        Napomene = NullToPrazno(Napomene)
+    End Sub
+
+    ''' <summary>Brings to the transfer what the receiving warehouse lacks.</summary>
+    Friend Shared Sub PrijenosniceDonosNedostajucih(ByVal ZagID As Integer, ByVal OtacID As Integer, ByVal Sklad1 As Integer, ByVal Sklad2 As Integer, ByVal VS1 As Short, ByVal VS2 As Short,
+                                                   ByVal Datum As Date, ByVal VrstaIsporuke As Short, ByRef Napomene As String)
+        PrijenosnicaServis("DonosNedostajucih", ZagID, OtacID, Sklad1, Sklad2, VS1, VS2, Datum, VrstaIsporuke, Nothing, 0, Napomene)
+    End Sub
+
+    ''' <summary>Moves the whole stock of the sending warehouse onto the transfer.</summary>
+    Friend Shared Sub PrijenosnicePraznjenjePolaznogSkladista(ByVal ZagID As Integer, ByVal OtacID As Integer, ByVal Sklad1 As Integer, ByVal Sklad2 As Integer, ByVal VS1 As Short, ByVal VS2 As Short,
+                                                             ByVal Datum As Date, ByVal VrstaIsporuke As Short, ByRef Napomene As String)
+        PrijenosnicaServis("PraznjenjePolaznog", ZagID, OtacID, Sklad1, Sklad2, VS1, VS2, Datum, VrstaIsporuke, Nothing, 0, Napomene)
+    End Sub
+
+    ''' <summary>The lines of an existing calculation (its lines in Stavke) onto the transfer.</summary>
+    Friend Shared Sub PrijenosniceOdPostojeceKalkulacije(ByVal ZagID As Integer, ByVal OtacID As Integer, ByVal Sklad1 As Integer, ByVal Sklad2 As Integer, ByVal VS1 As Short, ByVal VS2 As Short,
+                                                        ByVal Datum As Date, ByVal VrstaIsporuke As Short, ByVal NastaloOdZag As Integer, ByVal Stavke As DataTable, ByRef Napomene As String)
+        PrijenosnicaServis("OdKalkulacije", ZagID, OtacID, Sklad1, Sklad2, VS1, VS2, Datum, VrstaIsporuke, Stavke, NastaloOdZag, Napomene)
+    End Sub
+
+    ''' <summary>The shortages of an inventory (InvID) onto the transfer.</summary>
+    Friend Shared Sub PrijenosniceOdInventurnihManjkova(ByVal ZagID As Integer, ByVal OtacID As Integer, ByVal Sklad1 As Integer, ByVal Sklad2 As Integer, ByVal VS1 As Short, ByVal VS2 As Short,
+                                                       ByVal Datum As Date, ByVal VrstaIsporuke As Short, ByVal InvID As Integer, ByRef Napomene As String)
+        PrijenosnicaServis("OdInventure", ZagID, OtacID, Sklad1, Sklad2, VS1, VS2, Datum, VrstaIsporuke, Nothing, InvID, Napomene)
+    End Sub
+
+    ''' <summary>Splits an "other" document by its definition; Poruka is empty on success.</summary>
+    Friend Shared Sub Ostali_RascjepPoDefiniciji(ByVal ZagID As Integer, ByVal Skladiste As Integer, ByVal NaDan As Date, ByRef Poruka As String)
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            Dim odgovor As Integer = 0
+            Poruka = NullToPrazno(client.Rascjep_OstaliPoDefiniciji(gFirmaGUID, ZagID, Skladiste, NaDan, odgovor))
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Poruka = ex.Message
+        End Try
+    End Sub
+
+    ''' <summary>A new split document of the warehouse by the day's sales; Poruka is empty on success.</summary>
+    Friend Shared Sub Ostali_RascjepPoProdaji(ByVal Skladiste As Integer, ByVal NaDan As Date, ByRef Poruka As String)
+        Dim client As CloudRMServisi3.CloudRMServisi3Client = Servisi3()
+        Try
+            Dim odgovor As Integer = 0
+            Poruka = NullToPrazno(client.Rascjep_OstaliPoProdaji(gFirmaGUID, 0, Skladiste, NaDan, odgovor))
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Poruka = ex.Message
+        End Try
+    End Sub
+
+#End Region
+
 #Region " Zbirne narudzbe "
 
     ''' <summary>
