@@ -1150,6 +1150,111 @@ Public Class classServisiRM
 
 #End Region
 
+#Region " Pomocni dokumenti, normativi, inventure, radni nalozi "
+
+    ''' <summary>The years of the auxiliary documents.</summary>
+    Friend Shared Function PomDok_PopulateCBOGodine() As DataTable
+        Dim client As CloudRMServisi3.CloudRMServisi3Client = Servisi3()
+        Try
+            Dim ds As DataSet = client.PomDok_CBOGodina(gFirmaGUID, gLanguage)
+            client.Close()
+            If ds Is Nothing OrElse ds.Tables.Count = 0 Then Return New DataTable
+            Return ds.Tables(0)
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-PomDok_PopulateCBOGodine", ex.ToString)
+            Return New DataTable
+        End Try
+    End Function
+
+    ''' <summary>One auxiliary document's header.</summary>
+    Friend Shared Function LoadZagPomDok(ByVal ZagID As Integer) As DataTable
+        Dim client As CloudRMServisi3.CloudRMServisi3Client = Servisi3()
+        Try
+            Dim sMessage As String = String.Empty
+            LoadZagPomDok = client.PomDok_LoadZag(gFirmaGUID, ZagID, 1, sMessage)
+            client.Close()
+            Poruka(sMessage)
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-LoadZagPomDok", ex.ToString)
+            Return New DataTable
+        End Try
+    End Function
+
+    ''' <summary>One auxiliary document's line.</summary>
+    Friend Shared Function LoadStaPomDok(ByVal StaID As Integer) As DataTable
+        Dim client As CloudRMServisi3.CloudRMServisi3Client = Servisi3()
+        Try
+            Dim sMessage As String = String.Empty
+            LoadStaPomDok = client.PomDok_LoadSta(gFirmaGUID, StaID, 1, sMessage)
+            client.Close()
+            Poruka(sMessage)
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-LoadStaPomDok", ex.ToString)
+            Return New DataTable
+        End Try
+    End Function
+
+    ''' <summary>Fills the MRU box with the norm types of a norm kind.</summary>
+    Friend Shared Sub PopulateMRUTipoviNormativa(ByVal Vrsta As Integer, ByVal mru As DevExpress.XtraEditors.MRUEdit)
+        mru.Properties.Items.Clear()
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            Dim sOdgovor As String = String.Empty
+            Dim dt As DataTable = client.Normativi_TipviZaMRU(gFirmaGUID, Vrsta, sOdgovor)
+            client.Close()
+            If dt Is Nothing OrElse dt.Columns.Count = 0 Then Exit Sub
+            For Each r As DataRow In dt.Rows
+                If NullToPrazno(r(0)).Trim <> "" Then mru.Properties.Items.Add(NullToPrazno(r(0)).Trim)
+            Next
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-PopulateMRUTipoviNormativa", ex.ToString)
+        End Try
+    End Sub
+
+    ''' <summary>Adds to an inventory the codes that are in the books on its day; the answer.</summary>
+    Friend Shared Function Inventure_DonosKnjigovodstvenihSifri(ByVal ZagID As Integer, ByVal NaDan As Date, ByVal Skladiste As Short, ByVal VS As Short) As String
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            Inventure_DonosKnjigovodstvenihSifri = client.Inventure_DodavanjeKnjigovodstvenihSifri(gFirmaGUID, ZagID, Skladiste, VS, NaDan)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>Splits existing work orders as the table (the grid's rows) says; the answer.</summary>
+    Friend Shared Function RadniNalog_CijepanjeServis(ByVal Nalozi As DataTable) As String
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            Dim odgovor As Integer = 0
+            RadniNalog_CijepanjeServis = client.RadniNalozi_CijepanjePostojeceg(gFirmaGUID, Nalozi, odgovor)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>Spreads the material over the work orders as the table says; the answer.</summary>
+    Friend Shared Function RadniNalog_RasporedMaterijalaServis(ByVal Nalozi As DataTable) As String
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            Dim odgovor As Integer = 0
+            RadniNalog_RasporedMaterijalaServis = client.RadniNalozi_RasporedMaterijala(gFirmaGUID, Nalozi, odgovor)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+#End Region
+
 #Region " Zbirne narudzbe "
 
     ''' <summary>
