@@ -76,6 +76,8 @@ Namespace DevExpress.XtraGrid.Columns
         Public Property ImmediateUpdateAutoFilter As Boolean = True
         Public Property ImmediateUpdatePopupDateFilterOnCheck As DevExpress.Utils.DefaultBoolean
         Public Property ImmediateUpdatePopupDateFilterOnDateChange As DevExpress.Utils.DefaultBoolean
+        ' Whether the column's filter list offers the blank values (the stand-in's filter popup lists values only).
+        Public Property ShowBlanksFilterItems As DevExpress.Utils.DefaultBoolean = DevExpress.Utils.DefaultBoolean.True
     End Class
 
     Public Class GridColumn
