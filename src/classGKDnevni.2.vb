@@ -212,12 +212,88 @@ Partial Public Class classGKDnevni
     End Function
 #End Region
 
-    ''' <summary>Sends an archived document by e-mail; the service's answer.</summary>
-    Friend Shared Function Slanje_Emaila_Dokument(ByVal DocName As String, ByVal DDC As String, ByVal Email As String, ByVal Subject As String, ByVal Body As String, ByVal CCLista As String) As String
+#Region "Uvoz naloga i slanje izvjestaja"
+    ''' <summary>
+    ''' Imports the journal of the data set (its XML export); SaBrisanjem replaces an existing one,
+    ''' ProsireniFormat reads the extended layout. True when the service had nothing to report.
+    ''' </summary>
+    Friend Shared Function ImportNaloga(ByVal DS As DataSet, ByVal SaBrisanjem As Boolean, ByVal ProsireniFormat As Boolean) As Boolean
+        Dim client As CloudGK.CloudGKClient = GK()
+        Try
+            Dim poruka As String = client.GKNalog_ImportXML(gFirmaGUID, DS, SaBrisanjem, ProsireniFormat)
+            client.Close()
+            If Not String.IsNullOrEmpty(poruka) Then
+                WarningMessage(poruka)
+                Return False
+            End If
+            Return True
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classGKDnevni-ImportNaloga", ex.ToString)
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>Whether the journal is already there: 0 when not, as the service counts it.</summary>
+    Friend Shared Function ImportNaloga_Provjera(ByVal VN As String, ByVal Nalog As String, ByVal DatNalog As Date) As Short
+        Dim client As CloudGK.CloudGKClient = GK()
+        Try
+            ImportNaloga_Provjera = client.GKNalog_ImportXML_ProvjeraPostojanja(gFirmaGUID, VN, Nalog, DatNalog)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classGKDnevni-ImportNaloga_Provjera", ex.ToString)
+            Return -1
+        End Try
+    End Function
+
+    Private Shared Function Izvjestaji() As CloudReports.CloudReportsClient
         Dim client As New CloudReports.CloudReportsClient
         client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
         client.ClientCredentials.UserName.Password = gAutoLoginPassword
         client.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudReports"))
+        Return client
+    End Function
+
+    ''' <summary>
+    ''' The service makes the report (DXReportName with its arguments) as a PDF named PDFName and
+    ''' mails it; the service's answer, its message shown. Elektronski (the e-invoice send) is not a
+    ''' parameter of the operation and is not sent.
+    ''' </summary>
+    Friend Shared Function Slanje_Emaila_Reporta(ByVal DXReportName As String, ByVal Argumenti As Object(), ByVal PDFName As String, ByVal Email As String,
+                                                 ByVal Subject As String, ByVal Body As String, ByVal CCLista As String, ByVal Elektronski As Boolean) As String
+        Dim client As CloudReports.CloudReportsClient = Izvjestaji()
+        Try
+            Dim sMessage As String = String.Empty
+            Slanje_Emaila_Reporta = client.OpenReportCloud_SendMail(gFirmaGUID, DXReportName, PDFName, Argumenti, gLanguage, 0, Email, Subject, Body, CCLista, sMessage)
+            client.Close()
+            If Not String.IsNullOrEmpty(sMessage) Then WarningMessage(sMessage)
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classGKDnevni-Slanje_Emaila_Reporta", ex.ToString)
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>The same report mailed by the service to each addressee its arguments name; the answer.</summary>
+    Friend Shared Function Slanje_Emaila_reporta_Pojedinacno(ByVal DXReportName As String, ByVal Argumenti As Object(), ByVal PDFName As String) As String
+        Dim client As CloudReports.CloudReportsClient = Izvjestaji()
+        Try
+            Dim sMessage As String = String.Empty
+            Slanje_Emaila_reporta_Pojedinacno = client.OpenReportCloud_SendMail_Pojedinacno(gFirmaGUID, DXReportName, PDFName, Argumenti, gLanguage, 0, sMessage)
+            client.Close()
+            If Not String.IsNullOrEmpty(sMessage) Then WarningMessage(sMessage)
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classGKDnevni-Slanje_Emaila_reporta_Pojedinacno", ex.ToString)
+            Return ex.Message
+        End Try
+    End Function
+#End Region
+
+    ''' <summary>Sends an archived document by e-mail; the service's answer.</summary>
+    Friend Shared Function Slanje_Emaila_Dokument(ByVal DocName As String, ByVal DDC As String, ByVal Email As String, ByVal Subject As String, ByVal Body As String, ByVal CCLista As String) As String
+        Dim client As CloudReports.CloudReportsClient = Izvjestaji()
         Try
             Slanje_Emaila_Dokument = client.Slanje_Emaila_Dokument(gFirmaGUID, DocName, DDC, Email, Subject, Body, CCLista)
             client.Close()
