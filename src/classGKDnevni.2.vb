@@ -3,8 +3,9 @@ Imports System.ServiceModel
 ''' <summary>
 ''' The general ledger journal's service calls (CloudGK): lines and tree of the journal, the
 ''' journals of a period, the year lists, journal renumbering, the compensation journal, the bank
-''' statement rules, the yearly forms' data, the virman mark of an entry and the e-mail of an
-''' archived document. An instance loads the journal years on a thread for CallClientCallback.
+''' statement rules, the yearly forms' data, the virman mark of an entry, the journal import and
+''' the e-mails of reports and archived documents. An instance loads the journal years on a
+''' thread for CallClientCallback.
 ''' </summary>
 Partial Public Class classGKDnevni
 
