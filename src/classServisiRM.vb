@@ -940,6 +940,33 @@ Public Class classServisiRM
         End Try
     End Function
 
+    ''' <summary>The lines of a norm (-1 for none: the empty table with the lines' columns).</summary>
+    Friend Shared Function PopulateStaNormativi(ByVal ZagID As Integer) As DataTable
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            Dim sOdgovor As String = String.Empty
+            PopulateStaNormativi = client.PopulateGridNormativiSta(gFirmaGUID, ZagID, sOdgovor)
+            client.Close()
+            Poruka(sOdgovor)
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-PopulateStaNormativi", ex.ToString)
+            Return New DataTable
+        End Try
+    End Function
+
+    ''' <summary>Deletes the listed norm lines ("12,15,20"); a failure is reported.</summary>
+    Friend Shared Sub DeleteStaNorm(ByVal NizStavki As String)
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            client.DeleteStaNorm(gFirmaGUID, NizStavki)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-DeleteStaNorm", ex.ToString)
+        End Try
+    End Sub
+
     ''' <summary>Deletes a norm with its lines; the service's answer is shown.</summary>
     Friend Shared Function DeleteZagNorm(ByVal ZagID As Integer) As String
         Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
