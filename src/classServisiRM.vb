@@ -297,6 +297,30 @@ Public Class classServisiRM
         End Try
     End Function
 
+    ''' <summary>Refreshes the purchase prices of an invoice's lines; empty when done, else the message.</summary>
+    Friend Shared Function OsvjeziNCizCjenovnika(ByVal ZagID As Integer) As String
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            OsvjeziNCizCjenovnika = client.OsvjeziNCnaFakturi(gFirmaGUID, ZagID, gZ)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>Puts another partner (and, PromjeniPrimaoca, receiver) on the listed invoices; the answer.</summary>
+    Friend Shared Function PromjeniPartneraNaFakturama(ByVal NoviPartner As String, ByVal NizID As String, ByVal PromjeniPrimaoca As Boolean) As String
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            PromjeniPartneraNaFakturama = client.PromjenaPartneraNaDokumentu(gFirmaGUID, NizID, NoviPartner, PromjeniPrimaoca)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
     ''' <summary>Joins the invoice's lines of the same article and price; the answer is shown.</summary>
     Friend Shared Function Fakture_SpojiSrodneStavke(ByVal FazID As Integer) As String
         Dim client As CloudRMServisi3.CloudRMServisi3Client = Servisi3()
