@@ -1173,6 +1173,84 @@ Public Class classServisiRM
         PrijenosnicaServis("OdInventure", ZagID, OtacID, Sklad1, Sklad2, VS1, VS2, Datum, VrstaIsporuke, Nothing, InvID, Napomene)
     End Sub
 
+    ''' <summary>The lines of a transfer from the vehicle's service history (CloudServisiVozila).</summary>
+    Friend Shared Sub Prijenosnice_StavkeOdIstorijeVozila(ByVal ZagID As Integer, ByVal OtacID As Integer, ByVal Sklad1 As Integer, ByVal Sklad2 As Integer, ByVal VS1 As Short, ByVal VS2 As Short,
+                                                         ByVal Datum As Date, ByVal VrstaIsporuke As Short, ByVal Stavke As DataTable, ByRef Napomene As String)
+        Dim client As New CloudServisiVozila.CloudServisiVozilaClient
+        client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        client.ClientCredentials.UserName.Password = gAutoLoginPassword
+        client.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudServisiVozila"))
+        Try
+            Dim broj As Integer = 0
+            Napomene = NullToPrazno(client.Prijenosnica_StavkeOdIstorijeVozila(gFirmaGUID, ZagID, OtacID, CShort(Sklad1), CShort(Sklad2), VS1, VS2, Datum, VrstaIsporuke, Stavke, broj))
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Napomene = "GREŠKA: " & ex.Message
+        End Try
+    End Sub
+
+    ''' <summary>What a substitute code covers, for the supplier order.</summary>
+    Friend Shared Function NarudzbeDobav_DetaljiZamjenskog(ByVal ZamjenskaSifra As String) As DataSet
+        Dim client As CloudRMServisi2.CloudRMServisi2Client = Servisi2()
+        Try
+            NarudzbeDobav_DetaljiZamjenskog = client.NarudzbeDobavljaca_DetaljiZamjenskog(gFirmaGUID, ZamjenskaSifra)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-NarudzbeDobav_DetaljiZamjenskog", ex.ToString)
+            Return New DataSet
+        End Try
+    End Function
+
+    ''' <summary>Spreads a calculation's dependent costs over its lines; the answer.</summary>
+    Friend Shared Function Kalkulacije_RasporedZavisnihTroskova(ByVal ZagID As Integer, ByVal Skladiste As Short, ByVal VS As Short) As String
+        Dim client As CloudRMServisi3.CloudRMServisi3Client = Servisi3()
+        Try
+            Kalkulacije_RasporedZavisnihTroskova = client.Kalkulacija_RasporedZavisnihTroskova(gFirmaGUID, ZagID, Skladiste, CByte(VS), 0)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>The naming (UCD) documents of a calculation for the receiver; the answer.</summary>
+    Friend Shared Function Kalkulacije_GenerisanjeNaimenovanje(ByVal ZagID As Integer, ByVal UCD As String, ByVal Skladiste As Short, ByVal VD As Short, ByVal Dok As String, ByVal DatDok As Date) As String
+        Dim client As CloudRMServisi2.CloudRMServisi2Client = Servisi2()
+        Try
+            Kalkulacije_GenerisanjeNaimenovanje = client.Kalkulacije_GenerisanjeNaimenovanja(gFirmaGUID, ZagID, UCD, Skladiste, VD, Dok, DatDok)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>Gives every article of a calculation its serial number as UCD; the answer.</summary>
+    Friend Shared Function DodajSerBr_kaoUCD_naSveArtikleKalkulacije(ByVal ZagID As Integer) As String
+        Dim client As CloudRMServisi4.CloudRMServisi4Client = Servisi4()
+        Try
+            DodajSerBr_kaoUCD_naSveArtikleKalkulacije = client.Kalkulacije_DodajSerBr_kaoUCD_naSveArtikle(gFirmaGUID, CStr(ZagID))
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>Joins the second calculation (IzZagID) into the first (UZagID); the answer.</summary>
+    Friend Shared Function Kalkulacije_SpajanjeDvijeKalkulacije(ByVal UZagID As Integer, ByVal IzZagID As Integer) As String
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            Kalkulacije_SpajanjeDvijeKalkulacije = client.Zaduge_SpajanjeDvijeKalkulacije(gFirmaGUID, UZagID, IzZagID)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
     ''' <summary>Splits an "other" document by its definition; Poruka is empty on success.</summary>
     Friend Shared Sub Ostali_RascjepPoDefiniciji(ByVal ZagID As Integer, ByVal Skladiste As Integer, ByVal NaDan As Date, ByRef Poruka As String)
         Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
