@@ -2,9 +2,10 @@ Imports System.IO
 
 ''' <summary>
 ''' The service jobs of the goods documents (rounding of retail prices, customs declaration exports,
-''' FEFO expiry checks, auxiliary documents, splits of transfers, tenders, periodic inventories):
-''' each Shared member calls its operation on CloudRM, CloudRM6 or the CloudRMServisi services and
-''' hands back what the operation answers. An instance (form, kind, form name) runs the grid loads
+''' FEFO expiry checks, invoices, calculations, transfers and their splits, work orders, norms,
+''' auxiliary documents, tenders, periodic inventories, collective orders): each Shared member
+''' calls its operation on CloudRM, CloudRM5, CloudRM6, the CloudRMServisi services or
+''' CloudServisiVozila and hands back what the operation answers. An instance (form, kind, form name) runs the grid loads
 ''' on a background thread and gives the table to the form's callback on the form's thread.
 ''' </summary>
 Public Class classServisiRM
