@@ -2,9 +2,10 @@ Imports System.IO
 
 ''' <summary>
 ''' The service jobs of the goods documents (rounding of retail prices, customs declaration exports,
-''' FEFO expiry checks, auxiliary documents, splits of transfers, tenders, periodic inventories):
-''' each Shared member calls its operation on CloudRM, CloudRM6 or the CloudRMServisi services and
-''' hands back what the operation answers. An instance (form, kind, form name) runs the grid loads
+''' FEFO expiry checks, invoices, calculations, transfers and their splits, work orders, norms,
+''' auxiliary documents, tenders, periodic inventories, collective orders): each Shared member
+''' calls its operation on CloudRM, CloudRM5, CloudRM6, the CloudRMServisi services or
+''' CloudServisiVozila and hands back what the operation answers. An instance (form, kind, form name) runs the grid loads
 ''' on a background thread and gives the table to the form's callback on the form's thread.
 ''' </summary>
 Public Class classServisiRM
@@ -293,6 +294,30 @@ Public Class classServisiRM
         Catch ex As Exception
             client.Abort()
             GlobalServiceMessage("classServisiRM-AzurirajDodatniTekst", ex.ToString)
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>Refreshes the purchase prices of an invoice's lines; empty when done, else the message.</summary>
+    Friend Shared Function OsvjeziNCizCjenovnika(ByVal ZagID As Integer) As String
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            OsvjeziNCizCjenovnika = client.OsvjeziNCnaFakturi(gFirmaGUID, ZagID, gZ)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>Puts another partner (and, PromjeniPrimaoca, receiver) on the listed invoices; the answer.</summary>
+    Friend Shared Function PromjeniPartneraNaFakturama(ByVal NoviPartner As String, ByVal NizID As String, ByVal PromjeniPrimaoca As Boolean) As String
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            PromjeniPartneraNaFakturama = client.PromjenaPartneraNaDokumentu(gFirmaGUID, NizID, NoviPartner, PromjeniPrimaoca)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
             Return ex.Message
         End Try
     End Function
@@ -826,6 +851,537 @@ Public Class classServisiRM
         Dim forma As Object = _clientApp
         _clientApp.Invoke(New MethodInvoker(Sub() forma.PopulateGridova_Nabavke_Cjenovnik_Callback(ds, poruka)))
     End Sub
+
+#End Region
+
+#Region " Kalkulacije, radni nalozi, normativi "
+
+    Private Shared Function RM5() As CloudRM5.CloudRM5Client
+        Dim client As New CloudRM5.CloudRM5Client
+        client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        client.ClientCredentials.UserName.Password = gAutoLoginPassword
+        client.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRM5"))
+        Return client
+    End Function
+
+    Private Shared Function Servisi7() As CloudRMServisi7.CloudRMServisi7Client
+        Dim client As New CloudRMServisi7.CloudRMServisi7Client
+        client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        client.ClientCredentials.UserName.Password = gAutoLoginPassword
+        client.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRMServisi7"))
+        Return client
+    End Function
+
+    ''' <summary>The scrap document of a work order (and its parent); the service's answer.</summary>
+    Friend Shared Function RadniNalozi_GenerisanjeSkarta(ByVal ZagID As Integer, ByVal OtacZagID As Integer) As String
+        Dim client As CloudRMServisi2.CloudRMServisi2Client = Servisi2()
+        Try
+            RadniNalozi_GenerisanjeSkarta = client.RadniNalozi_GenerisanjeSkarta(gFirmaGUID, ZagID, OtacZagID)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>The scrap of a calculation moved into other documents of the warehouse.</summary>
+    Friend Shared Function Kalkulacije_GenerisanjeSkarta_u_OstaleDokumente(ByVal IzKalkID As Integer, ByVal NaSkladistu As Short, ByVal VS As Short) As String
+        Dim client As CloudRMServisi2.CloudRMServisi2Client = Servisi2()
+        Try
+            Kalkulacije_GenerisanjeSkarta_u_OstaleDokumente = client.Kalkulacije_GenerisanjeSkarta_u_OstaleDokumente(gFirmaGUID, IzKalkID, NaSkladistu, VS)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>New calculations of the document split by customs tariff into the receiving warehouse.</summary>
+    Friend Shared Function Kalkulacije_KreiranjePoCarinskimTarifama(ByVal ZagID As Integer, ByVal VS As Short, ByVal VD As Short, ByVal DolaznoSkladiste As Short) As String
+        Dim client As CloudRMServisi4.CloudRMServisi4Client = Servisi4()
+        Try
+            Kalkulacije_KreiranjePoCarinskimTarifama = client.Kalkulacije_KreiranjePoCarinskimTarifama(gFirmaGUID, ZagID, VS, VD, DolaznoSkladiste)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>Refreshes the articles of an auxiliary document from the table; empty when done.</summary>
+    Friend Shared Function PomDok_OsvjezavanjeArtikala(ByVal Artikli As DataTable) As String
+        Dim client As CloudRMServisi3.CloudRMServisi3Client = Servisi3()
+        Try
+            Dim oldID As Integer = 0, newID As Integer = 0
+            PomDok_OsvjezavanjeArtikala = client.PomDok_OsvjezavanjeArtikala(gFirmaGUID, False, Artikli, oldID, newID)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>A work order with its lines (the service's data set).</summary>
+    Friend Shared Function LoadZagRN(ByVal ZagID As Integer) As DataSet
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Dim ds As New DataSet
+        Try
+            Poruka(client.LoadZagRN(gFirmaGUID, ZagID, ds))
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-LoadZagRN", ex.ToString)
+            Return New DataSet
+        End Try
+        If ds Is Nothing Then ds = New DataSet
+        Return ds
+    End Function
+
+    Friend Shared Function LoadZagNormativi(ByVal ZagID As Integer) As DataTable
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            Dim sOdgovor As String = String.Empty
+            LoadZagNormativi = client.LoadZagNormativi(gFirmaGUID, ZagID, sOdgovor)
+            client.Close()
+            Poruka(sOdgovor)
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-LoadZagNormativi", ex.ToString)
+            Return New DataTable
+        End Try
+    End Function
+
+    Friend Shared Function LoadStaNormativi(ByVal StaID As Integer) As DataTable
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            Dim sOdgovor As String = String.Empty
+            LoadStaNormativi = client.LoadStaNormativi(gFirmaGUID, StaID, sOdgovor)
+            client.Close()
+            Poruka(sOdgovor)
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-LoadStaNormativi", ex.ToString)
+            Return New DataTable
+        End Try
+    End Function
+
+    ''' <summary>The lines of a norm (-1 for none: the empty table with the lines' columns).</summary>
+    Friend Shared Function PopulateStaNormativi(ByVal ZagID As Integer) As DataTable
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            Dim sOdgovor As String = String.Empty
+            PopulateStaNormativi = client.PopulateGridNormativiSta(gFirmaGUID, ZagID, sOdgovor)
+            client.Close()
+            Poruka(sOdgovor)
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-PopulateStaNormativi", ex.ToString)
+            Return New DataTable
+        End Try
+    End Function
+
+    ''' <summary>Deletes the listed norm lines ("12,15,20"); a failure is reported.</summary>
+    Friend Shared Sub DeleteStaNorm(ByVal NizStavki As String)
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            client.DeleteStaNorm(gFirmaGUID, NizStavki)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-DeleteStaNorm", ex.ToString)
+        End Try
+    End Sub
+
+    ''' <summary>Deletes a norm with its lines; the service's answer is shown.</summary>
+    Friend Shared Function DeleteZagNorm(ByVal ZagID As Integer) As String
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            DeleteZagNorm = Poruka(client.DeleteZagNorm(gFirmaGUID, ZagID))
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-DeleteZagNorm", ex.ToString)
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>The prices of a document's lines against the price list, for the price check.</summary>
+    Friend Shared Function KontrolaCijena_PopulateGrid(ByVal ZagID As Integer) As DataTable
+        Dim client As CloudRM.CloudRMClient = RM()
+        Try
+            Dim sErr As String = String.Empty
+            Dim ds As DataSet = client.KontrolaCijena_PopulateGrid(gFirmaGUID, ZagID, sErr)
+            client.Close()
+            Poruka(sErr)
+            If ds Is Nothing OrElse ds.Tables.Count = 0 Then Return New DataTable("Stavke")
+            Return ds.Tables(0)
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-KontrolaCijena_PopulateGrid", ex.ToString)
+            Return New DataTable("Stavke")
+        End Try
+    End Function
+
+    ''' <summary>The same for an invoice.</summary>
+    Friend Shared Function KontrolaCijena_PopulateGrid_ZaFakture(ByVal ZagID As Integer) As DataTable
+        Dim client As CloudRMServisi2.CloudRMServisi2Client = Servisi2()
+        Try
+            Dim sErr As String = String.Empty
+            Dim ds As DataSet = client.KontrolaCijena_PopulateGrid_ZaFakture(gFirmaGUID, ZagID, sErr)
+            client.Close()
+            Poruka(sErr)
+            If ds Is Nothing OrElse ds.Tables.Count = 0 Then Return New DataTable("Stavke")
+            Return ds.Tables(0)
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-KontrolaCijena_PopulateGrid_ZaFakture", ex.ToString)
+            Return New DataTable("Stavke")
+        End Try
+    End Function
+
+    ''' <summary>Lines of a calculation from a supplier's text file (Zalrario format); the answer.</summary>
+    Friend Shared Function ImportKalkulacija_Zalrario(ByVal ZagID As Integer, ByVal Tekst As String, ByVal isZalrario As Boolean, ByVal Sklad As Short, ByVal VS As Short, ByVal mGNC As Short, ByVal mGZ As Short) As String
+        Dim client As CloudRM5.CloudRM5Client = RM5()
+        Try
+            ImportKalkulacija_Zalrario = client.ImportKalkulacija_Zalrario(gFirmaGUID, ZagID, Tekst, Sklad, VS, mGNC, mGZ)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+    Friend Shared Function ImportKalkulacija_Yamamay(ByVal ZagID As Integer, ByVal Tekst As String, ByVal Sklad As Short, ByVal VS As Short, ByVal mGNC As Short, ByVal mGZ As Short) As String
+        Dim client As CloudRM5.CloudRM5Client = RM5()
+        Try
+            ImportKalkulacija_Yamamay = client.ImportKalkulacija_Yamamay(gFirmaGUID, ZagID, Tekst, Sklad, VS, mGNC, mGZ)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+    Friend Shared Function ImportKalkulacija_TekDok(ByVal ZagID As Integer, ByVal Tekst As String, ByVal Sklad As Short, ByVal VS As Short, ByVal mGNC As Short, ByVal mGZ As Short,
+                                                   ByVal ProizvID As String, ByVal Datum As Date, ByVal Valuta As String) As String
+        Dim client As CloudRM5.CloudRM5Client = RM5()
+        Try
+            ImportKalkulacija_TekDok = client.ImportKalkulacija_TekDok(gFirmaGUID, ZagID, Tekst, Sklad, VS, mGNC, mGZ, ProizvID, Datum, Valuta)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>Lines of a calculation from another firm's invoice (its data set).</summary>
+    Friend Shared Function ImportKalkulacija_CloudFaktura(ByVal ZagID As Integer, ByVal DS As DataSet, ByVal Sklad As Short, ByVal VS As Short, ByVal mGNC As Short, ByVal mGZ As Short) As String
+        Dim client As CloudRMServisi7.CloudRMServisi7Client = Servisi7()
+        Try
+            ImportKalkulacija_CloudFaktura = client.ImportKalkulacija_CloudFaktura(gFirmaGUID, ZagID, DS, Sklad, VS, mGNC, mGZ)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>Settles a hotel invoice against the customer's account; the answer is shown.</summary>
+    Friend Shared Function Fakture_RazduziHotel(ByVal FazID As Integer, ByVal KontoPartnera As String) As String
+        Dim client As CloudRMServisi3.CloudRMServisi3Client = Servisi3()
+        Try
+            Fakture_RazduziHotel = Poruka(client.Fakture_RazduziHotel(gFirmaGUID, FazID, KontoPartnera))
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-Fakture_RazduziHotel", ex.ToString)
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' An invoice (new for FazID 0) from the listed vehicle work orders; its id, 0 on failure, and
+    ''' the service's message in Poruka.
+    ''' </summary>
+    Friend Shared Function Fakture_IzRadnihNalogaVozila(ByVal NizRN As String, ByVal Kupac As String, ByVal FazID As Integer, ByVal Datum As Date, ByVal NacinPlacanja As Short,
+                                                        ByVal ObrJed As String, ByVal DPO As Date, ByVal Valuta As String, ByVal SpojiKolicine As Boolean, ByVal VS As Short,
+                                                        ByRef Poruka As String) As Integer
+        Dim client As CloudRM.CloudRMClient = RM()
+        Try
+            Fakture_IzRadnihNalogaVozila = client.Fakture_IzRadnihNalogaVozila(gFirmaGUID, NizRN, Kupac, FazID, Datum, NacinPlacanja, ObrJed, DPO, Valuta, SpojiKolicine, GetUser.UserID, VS, Poruka)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Poruka = ex.Message
+            Return 0
+        End Try
+    End Function
+
+#End Region
+
+#Region " Prijenosnice i rascjepi "
+
+    ''' <summary>
+    ''' The lines a transfer (ZagID, its receiving document OtacID) gets from one of the transfer
+    ''' services; the delivery kind goes as the service's price method. Napomene gets the service's
+    ''' notes, "GREŠKA: ..." when it failed.
+    ''' </summary>
+    Private Shared Sub PrijenosnicaServis(ByVal Servis As String, ByVal ZagID As Integer, ByVal OtacID As Integer, ByVal Sklad1 As Integer, ByVal Sklad2 As Integer,
+                                          ByVal VS1 As Short, ByVal VS2 As Short, ByVal Datum As Date, ByVal NacinCijena As Short, ByVal Polazno As DataTable,
+                                          ByVal NastaloOdZag As Integer, ByRef Napomene As String)
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            Dim odgovor As Integer = 0
+            Select Case Servis
+                Case "DonosNedostajucih"
+                    Napomene = client.Prijenosnice_DonosNedostajucihKolicina(gFirmaGUID, ZagID, OtacID, CShort(Sklad1), CShort(Sklad2), VS1, VS2, Datum, gNC, gK, gZ, NacinCijena, gLanguage, Polazno, NastaloOdZag, odgovor)
+                Case "PraznjenjePolaznog"
+                    Napomene = client.Prijenosnice_PraznjenjePolaznogSkladista(gFirmaGUID, ZagID, OtacID, CShort(Sklad1), CShort(Sklad2), VS1, VS2, Datum, gNC, gK, gZ, NacinCijena, gLanguage, Polazno, NastaloOdZag, odgovor)
+                Case "OdKalkulacije"
+                    Napomene = client.Prijenosnice_PravljenjeOdKalkulacije(gFirmaGUID, ZagID, OtacID, CShort(Sklad1), CShort(Sklad2), VS1, VS2, Datum, gNC, gK, gZ, NacinCijena, gLanguage, Polazno, NastaloOdZag, odgovor)
+                Case "OdInventure"
+                    Napomene = client.Prijenosnice_PravljenjeOdInventure(gFirmaGUID, ZagID, OtacID, CShort(Sklad1), CShort(Sklad2), VS1, VS2, Datum, gNC, gK, gZ, NacinCijena, gLanguage, Polazno, NastaloOdZag, odgovor)
+            End Select
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Napomene = "GREŠKA: " & ex.Message
+        End Try
+        Napomene = NullToPrazno(Napomene)
+    End Sub
+
+    ''' <summary>Brings to the transfer what the receiving warehouse lacks.</summary>
+    Friend Shared Sub PrijenosniceDonosNedostajucih(ByVal ZagID As Integer, ByVal OtacID As Integer, ByVal Sklad1 As Integer, ByVal Sklad2 As Integer, ByVal VS1 As Short, ByVal VS2 As Short,
+                                                   ByVal Datum As Date, ByVal VrstaIsporuke As Short, ByRef Napomene As String)
+        PrijenosnicaServis("DonosNedostajucih", ZagID, OtacID, Sklad1, Sklad2, VS1, VS2, Datum, VrstaIsporuke, Nothing, 0, Napomene)
+    End Sub
+
+    ''' <summary>Moves the whole stock of the sending warehouse onto the transfer.</summary>
+    Friend Shared Sub PrijenosnicePraznjenjePolaznogSkladista(ByVal ZagID As Integer, ByVal OtacID As Integer, ByVal Sklad1 As Integer, ByVal Sklad2 As Integer, ByVal VS1 As Short, ByVal VS2 As Short,
+                                                             ByVal Datum As Date, ByVal VrstaIsporuke As Short, ByRef Napomene As String)
+        PrijenosnicaServis("PraznjenjePolaznog", ZagID, OtacID, Sklad1, Sklad2, VS1, VS2, Datum, VrstaIsporuke, Nothing, 0, Napomene)
+    End Sub
+
+    ''' <summary>The lines of an existing calculation (its lines in Stavke) onto the transfer.</summary>
+    Friend Shared Sub PrijenosniceOdPostojeceKalkulacije(ByVal ZagID As Integer, ByVal OtacID As Integer, ByVal Sklad1 As Integer, ByVal Sklad2 As Integer, ByVal VS1 As Short, ByVal VS2 As Short,
+                                                        ByVal Datum As Date, ByVal VrstaIsporuke As Short, ByVal NastaloOdZag As Integer, ByVal Stavke As DataTable, ByRef Napomene As String)
+        PrijenosnicaServis("OdKalkulacije", ZagID, OtacID, Sklad1, Sklad2, VS1, VS2, Datum, VrstaIsporuke, Stavke, NastaloOdZag, Napomene)
+    End Sub
+
+    ''' <summary>The shortages of an inventory (InvID) onto the transfer.</summary>
+    Friend Shared Sub PrijenosniceOdInventurnihManjkova(ByVal ZagID As Integer, ByVal OtacID As Integer, ByVal Sklad1 As Integer, ByVal Sklad2 As Integer, ByVal VS1 As Short, ByVal VS2 As Short,
+                                                       ByVal Datum As Date, ByVal VrstaIsporuke As Short, ByVal InvID As Integer, ByRef Napomene As String)
+        PrijenosnicaServis("OdInventure", ZagID, OtacID, Sklad1, Sklad2, VS1, VS2, Datum, VrstaIsporuke, Nothing, InvID, Napomene)
+    End Sub
+
+    ''' <summary>The lines of a transfer from the vehicle's service history (CloudServisiVozila).</summary>
+    Friend Shared Sub Prijenosnice_StavkeOdIstorijeVozila(ByVal ZagID As Integer, ByVal OtacID As Integer, ByVal Sklad1 As Integer, ByVal Sklad2 As Integer, ByVal VS1 As Short, ByVal VS2 As Short,
+                                                         ByVal Datum As Date, ByVal VrstaIsporuke As Short, ByVal Stavke As DataTable, ByRef Napomene As String)
+        Dim client As New CloudServisiVozila.CloudServisiVozilaClient
+        client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        client.ClientCredentials.UserName.Password = gAutoLoginPassword
+        client.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudServisiVozila"))
+        Try
+            Dim broj As Integer = 0
+            Napomene = NullToPrazno(client.Prijenosnica_StavkeOdIstorijeVozila(gFirmaGUID, ZagID, OtacID, CShort(Sklad1), CShort(Sklad2), VS1, VS2, Datum, VrstaIsporuke, Stavke, broj))
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Napomene = "GREŠKA: " & ex.Message
+        End Try
+    End Sub
+
+    ''' <summary>What a substitute code covers, for the supplier order.</summary>
+    Friend Shared Function NarudzbeDobav_DetaljiZamjenskog(ByVal ZamjenskaSifra As String) As DataSet
+        Dim client As CloudRMServisi2.CloudRMServisi2Client = Servisi2()
+        Try
+            NarudzbeDobav_DetaljiZamjenskog = client.NarudzbeDobavljaca_DetaljiZamjenskog(gFirmaGUID, ZamjenskaSifra)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-NarudzbeDobav_DetaljiZamjenskog", ex.ToString)
+            Return New DataSet
+        End Try
+    End Function
+
+    ''' <summary>Spreads a calculation's dependent costs over its lines; the answer.</summary>
+    Friend Shared Function Kalkulacije_RasporedZavisnihTroskova(ByVal ZagID As Integer, ByVal Skladiste As Short, ByVal VS As Short) As String
+        Dim client As CloudRMServisi3.CloudRMServisi3Client = Servisi3()
+        Try
+            Kalkulacije_RasporedZavisnihTroskova = client.Kalkulacija_RasporedZavisnihTroskova(gFirmaGUID, ZagID, Skladiste, CByte(VS), 0)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>The naming (UCD) documents of a calculation for the receiver; the answer.</summary>
+    Friend Shared Function Kalkulacije_GenerisanjeNaimenovanje(ByVal ZagID As Integer, ByVal UCD As String, ByVal Skladiste As Short, ByVal VD As Short, ByVal Dok As String, ByVal DatDok As Date) As String
+        Dim client As CloudRMServisi2.CloudRMServisi2Client = Servisi2()
+        Try
+            Kalkulacije_GenerisanjeNaimenovanje = client.Kalkulacije_GenerisanjeNaimenovanja(gFirmaGUID, ZagID, UCD, Skladiste, VD, Dok, DatDok)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>Gives every article of a calculation its serial number as UCD; the answer.</summary>
+    Friend Shared Function DodajSerBr_kaoUCD_naSveArtikleKalkulacije(ByVal ZagID As Integer) As String
+        Dim client As CloudRMServisi4.CloudRMServisi4Client = Servisi4()
+        Try
+            DodajSerBr_kaoUCD_naSveArtikleKalkulacije = client.Kalkulacije_DodajSerBr_kaoUCD_naSveArtikle(gFirmaGUID, CStr(ZagID))
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>Joins the second calculation (IzZagID) into the first (UZagID); the answer.</summary>
+    Friend Shared Function Kalkulacije_SpajanjeDvijeKalkulacije(ByVal UZagID As Integer, ByVal IzZagID As Integer) As String
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            Kalkulacije_SpajanjeDvijeKalkulacije = client.Zaduge_SpajanjeDvijeKalkulacije(gFirmaGUID, UZagID, IzZagID)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>Splits an "other" document by its definition; Poruka is empty on success.</summary>
+    Friend Shared Sub Ostali_RascjepPoDefiniciji(ByVal ZagID As Integer, ByVal Skladiste As Integer, ByVal NaDan As Date, ByRef Poruka As String)
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            Dim odgovor As Integer = 0
+            Poruka = NullToPrazno(client.Rascjep_OstaliPoDefiniciji(gFirmaGUID, ZagID, Skladiste, NaDan, odgovor))
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Poruka = ex.Message
+        End Try
+    End Sub
+
+    ''' <summary>A new split document of the warehouse by the day's sales; Poruka is empty on success.</summary>
+    Friend Shared Sub Ostali_RascjepPoProdaji(ByVal Skladiste As Integer, ByVal NaDan As Date, ByRef Poruka As String)
+        Dim client As CloudRMServisi3.CloudRMServisi3Client = Servisi3()
+        Try
+            Dim odgovor As Integer = 0
+            Poruka = NullToPrazno(client.Rascjep_OstaliPoProdaji(gFirmaGUID, 0, Skladiste, NaDan, odgovor))
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Poruka = ex.Message
+        End Try
+    End Sub
+
+#End Region
+
+#Region " Pomocni dokumenti, normativi, inventure, radni nalozi "
+
+    ''' <summary>The years of the auxiliary documents.</summary>
+    Friend Shared Function PomDok_PopulateCBOGodine() As DataTable
+        Dim client As CloudRMServisi3.CloudRMServisi3Client = Servisi3()
+        Try
+            Dim ds As DataSet = client.PomDok_CBOGodina(gFirmaGUID, gLanguage)
+            client.Close()
+            If ds Is Nothing OrElse ds.Tables.Count = 0 Then Return New DataTable
+            Return ds.Tables(0)
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-PomDok_PopulateCBOGodine", ex.ToString)
+            Return New DataTable
+        End Try
+    End Function
+
+    ''' <summary>One auxiliary document's header.</summary>
+    Friend Shared Function LoadZagPomDok(ByVal ZagID As Integer) As DataTable
+        Dim client As CloudRMServisi3.CloudRMServisi3Client = Servisi3()
+        Try
+            Dim sMessage As String = String.Empty
+            LoadZagPomDok = client.PomDok_LoadZag(gFirmaGUID, ZagID, 1, sMessage)
+            client.Close()
+            Poruka(sMessage)
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-LoadZagPomDok", ex.ToString)
+            Return New DataTable
+        End Try
+    End Function
+
+    ''' <summary>One auxiliary document's line.</summary>
+    Friend Shared Function LoadStaPomDok(ByVal StaID As Integer) As DataTable
+        Dim client As CloudRMServisi3.CloudRMServisi3Client = Servisi3()
+        Try
+            Dim sMessage As String = String.Empty
+            LoadStaPomDok = client.PomDok_LoadSta(gFirmaGUID, StaID, 1, sMessage)
+            client.Close()
+            Poruka(sMessage)
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-LoadStaPomDok", ex.ToString)
+            Return New DataTable
+        End Try
+    End Function
+
+    ''' <summary>Fills the MRU box with the norm types of a norm kind.</summary>
+    Friend Shared Sub PopulateMRUTipoviNormativa(ByVal Vrsta As Integer, ByVal mru As DevExpress.XtraEditors.MRUEdit)
+        mru.Properties.Items.Clear()
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            Dim sOdgovor As String = String.Empty
+            Dim dt As DataTable = client.Normativi_TipviZaMRU(gFirmaGUID, Vrsta, sOdgovor)
+            client.Close()
+            If dt Is Nothing OrElse dt.Columns.Count = 0 Then Exit Sub
+            For Each r As DataRow In dt.Rows
+                If NullToPrazno(r(0)).Trim <> "" Then mru.Properties.Items.Add(NullToPrazno(r(0)).Trim)
+            Next
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-PopulateMRUTipoviNormativa", ex.ToString)
+        End Try
+    End Sub
+
+    ''' <summary>Adds to an inventory the codes that are in the books on its day; the answer.</summary>
+    Friend Shared Function Inventure_DonosKnjigovodstvenihSifri(ByVal ZagID As Integer, ByVal NaDan As Date, ByVal Skladiste As Short, ByVal VS As Short) As String
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            Inventure_DonosKnjigovodstvenihSifri = client.Inventure_DodavanjeKnjigovodstvenihSifri(gFirmaGUID, ZagID, Skladiste, VS, NaDan)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>Splits existing work orders as the table (the grid's rows) says; the answer.</summary>
+    Friend Shared Function RadniNalog_CijepanjeServis(ByVal Nalozi As DataTable) As String
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            Dim odgovor As Integer = 0
+            RadniNalog_CijepanjeServis = client.RadniNalozi_CijepanjePostojeceg(gFirmaGUID, Nalozi, odgovor)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>Spreads the material over the work orders as the table says; the answer.</summary>
+    Friend Shared Function RadniNalog_RasporedMaterijalaServis(ByVal Nalozi As DataTable) As String
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            Dim odgovor As Integer = 0
+            RadniNalog_RasporedMaterijalaServis = client.RadniNalozi_RasporedMaterijala(gFirmaGUID, Nalozi, odgovor)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
 
 #End Region
 
