@@ -3,8 +3,9 @@ Imports LineWin
 
 ' The screens of issue 15, part D (document manager, travel orders, vehicle service, CRM, tools, reports), each
 ' through its own code against the stand-in cloud server (stubs/CloudServer) on the address of app.config
-' (127.0.0.1:8733). What a read gives back is seeded as DataSet XML per operation family; saves go through the
-' screen and are read back through it.
+' (127.0.0.1:8733 by default). What a read gives back is seeded as DataSet XML per operation family; saves go through the
+' screen and are read back through it. The server listens on the port of the address the program calls
+' (modPomocneFunkcije.CloudBaseAddress).
 Public Class ScreensDServer
     Implements IDisposable
 
@@ -32,10 +33,11 @@ Public Class ScreensDServer
         Sjeme("GridPomocneEvidencije", T("Evidencije", {"SerBr", "Sifra", "Datum"}, {"SN-100", "A-1", New Date(2026, 10, 1)}))
         Sjeme("SQLExportPivot_Procedure", T("Procedure", {"NAME", "FNAME"}, {"us_Prodaja", "Prodaja po grupama"}),
               T("Parametri", {"sp_name", "p_name", "p_type", "p_value"}, {"us_Prodaja", "@Godina", "INT", ""}))
-        Sjeme("SQLExportPivot_Procedura_Byte", T("Rezultat", {"Grupa", "Iznos"}, {"Voce", 120D}, {"Povrce", 80D}))
+        ' The parameters that these two send are kept under the company, so their answers are seeded there too.
+        SjemeFirme("SQLExportPivot_Procedura_Byte", T("Rezultat", {"Grupa", "Iznos"}, {"Voce", 120D}, {"Povrce", 80D}))
         Sjeme("SQLExportTree_Procedure", T("Procedure", {"NAME", "FNAME"}, {"us_Konta", "Kontni plan"}),
               T("Parametri", {"sp_name", "p_name", "p_type", "p_value"}, {"us_Konta", "@Klasa", "VARCHAR", ""}))
-        Sjeme("SQLExportTree_Procedura_Byte", T("Stablo", {"ID", "ParentID", "Naziv"}, {1, 0, "Klasa 2"}, {2, 1, "Kupci"}))
+        SjemeFirme("SQLExportTree_Procedura_Byte", T("Stablo", {"ID", "ParentID", "Naziv"}, {1, 0, "Klasa 2"}, {2, 1, "Kupci"}))
         Sjeme("SpisakUgradjenihDijelovaIzIstorije", T("Dijelovi", {"RMS_SIFRA", "NAZIV", "KOLICINA"}, {"FILT-1", "Filter ulja", 1D}, {"PL-2", "Plocice", 4D}))
         Sjeme("Rascjep", T("Rascjep", {"SIFRA", "NAZIV", "KOLICINA"}, {"A-1", "Jabuke", 0D}))
         Sjeme("Report_TKM", T("RobnoTablica", {"RBR", "RMZ_DATDOK", "VDNaziv", "RMS_IZLAZMPV"}, {1, New Date(2026, 12, 1), "Maloprodaja", 35.5D}))
@@ -43,7 +45,7 @@ Public Class ScreensDServer
         Sjeme("Report_UCD_EvidencijaMaterijala", T("EvidencijaMaterijala", {"CT", "CTNAZIV", "JM", "ULAZ"}, {"7208", "Lim", "kg", 100D}))
         Sjeme("Report_UCD_RazduzniList", T("RazduzniList", {"CT", "CTNAZIV", "JM", "IZLAZ"}, {"7208", "Lim", "kg", 40D}))
         Sjeme("Dashboard_TopKupciDobavljaci", T("Top", {"vrsta", "Partner", "Saldo"}, {CShort(0), "Kupac d.o.o.", 500D}, {CShort(1), "Dobavljac d.o.o.", 900D}))
-        server = New CloudServer.Server(8733, seed, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, seed, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
         server.Start()
         modConstants.gFirmaGUID = Firma
         modConstants.gOnlineOffLine = 1
@@ -70,11 +72,20 @@ Public Class ScreensDServer
     End Function
 
     Private Sub Sjeme(ByVal porodica As String, ByVal ParamArray tabele As DataTable())
+        Upisi(seed, porodica, tabele)
+    End Sub
+
+    Private Sub SjemeFirme(ByVal porodica As String, ByVal ParamArray tabele As DataTable())
+        Directory.CreateDirectory(Path.Combine(seed, Firma))
+        Upisi(Path.Combine(seed, Firma), porodica, tabele)
+    End Sub
+
+    Private Shared Sub Upisi(ByVal folder As String, ByVal porodica As String, ByVal tabele As DataTable())
         Dim ds As New DataSet(porodica)
         For Each tabela In tabele
             ds.Tables.Add(tabela)
         Next
-        ds.WriteXml(Path.Combine(seed, porodica & ".xml"), XmlWriteMode.WriteSchema)
+        ds.WriteXml(Path.Combine(folder, porodica & ".xml"), XmlWriteMode.WriteSchema)
     End Sub
 End Class
 
@@ -236,9 +247,9 @@ Public Class ScreensDTests
 
     <Fact>
     Public Sub CaptureFormHandsThePictureToTheCaller()
-        Dim dobijena As Image = Nothing
+        Dim dobijena As System.Drawing.Image = Nothing
         Using f As New CaptureForm With {.SetCaptureCallBack = Sub(s) dobijena = s}
-            f.Slika = New Bitmap(40, 30)
+            f.Slika = New System.Drawing.Bitmap(40, 30)
             f.Prenesi()
         End Using
         Assert.Equal(40, dobijena.Width)
