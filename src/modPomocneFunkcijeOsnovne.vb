@@ -487,7 +487,8 @@ Partial Module modPomocneFunkcije
     ''' </summary>
     Friend Function Drow_DT(ByVal Slog As DataRow, Optional ByVal SaPromjenama As Boolean = False) As DataTable
         Dim dt As DataTable = Slog.Table.Clone
-        dt.ImportRow(Slog)
+        ' ImportRow copies nothing from a row that was made with NewRow and not yet added.
+        If Slog.RowState = DataRowState.Detached Then dt.Rows.Add(Slog.ItemArray) Else dt.ImportRow(Slog)
         If Not SaPromjenama Then dt.AcceptChanges()
         Return dt
     End Function
