@@ -19,26 +19,63 @@ Partial Class IzborFirmiForm
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.lblKorisnik = New DevExpress.XtraEditors.LabelControl()
+        Me.txtKorisnik = New DevExpress.XtraEditors.TextEdit()
+        Me.lblLozinka = New DevExpress.XtraEditors.LabelControl()
+        Me.txtLozinka = New DevExpress.XtraEditors.TextEdit()
         Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
         Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.colFirmaID = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colNaziv = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.btnOK = New DevExpress.XtraEditors.SimpleButton()
         Me.btnOtkazi = New DevExpress.XtraEditors.SimpleButton()
+        CType(Me.txtKorisnik.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtLozinka.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
+        '
+        'lblKorisnik
+        '
+        Me.lblKorisnik.Location = New System.Drawing.Point(12, 16)
+        Me.lblKorisnik.Name = "lblKorisnik"
+        Me.lblKorisnik.Size = New System.Drawing.Size(90, 13)
+        Me.lblKorisnik.TabIndex = 5
+        Me.lblKorisnik.Text = "Korisnik"
+        '
+        'txtKorisnik
+        '
+        Me.txtKorisnik.Location = New System.Drawing.Point(110, 12)
+        Me.txtKorisnik.Name = "txtKorisnik"
+        Me.txtKorisnik.Size = New System.Drawing.Size(302, 20)
+        Me.txtKorisnik.TabIndex = 0
+        '
+        'lblLozinka
+        '
+        Me.lblLozinka.Location = New System.Drawing.Point(12, 44)
+        Me.lblLozinka.Name = "lblLozinka"
+        Me.lblLozinka.Size = New System.Drawing.Size(90, 13)
+        Me.lblLozinka.TabIndex = 6
+        Me.lblLozinka.Text = "Lozinka"
+        '
+        'txtLozinka
+        '
+        Me.txtLozinka.Location = New System.Drawing.Point(110, 40)
+        Me.txtLozinka.Name = "txtLozinka"
+        Me.txtLozinka.Properties.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
+        Me.txtLozinka.Size = New System.Drawing.Size(302, 20)
+        Me.txtLozinka.TabIndex = 1
         '
         'GridControl1
         '
         Me.GridControl1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.GridControl1.Location = New System.Drawing.Point(12, 12)
+        Me.GridControl1.Location = New System.Drawing.Point(12, 68)
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.Name = "GridControl1"
-        Me.GridControl1.Size = New System.Drawing.Size(400, 250)
-        Me.GridControl1.TabIndex = 0
+        Me.GridControl1.Size = New System.Drawing.Size(400, 194)
+        Me.GridControl1.TabIndex = 2
         Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
         '
         'GridView1
@@ -69,7 +106,7 @@ Partial Class IzborFirmiForm
         Me.btnOK.Location = New System.Drawing.Point(316, 270)
         Me.btnOK.Name = "btnOK"
         Me.btnOK.Size = New System.Drawing.Size(96, 32)
-        Me.btnOK.TabIndex = 1
+        Me.btnOK.TabIndex = 3
         Me.btnOK.Text = "OK"
         '
         'btnOtkazi
@@ -79,7 +116,7 @@ Partial Class IzborFirmiForm
         Me.btnOtkazi.Location = New System.Drawing.Point(12, 270)
         Me.btnOtkazi.Name = "btnOtkazi"
         Me.btnOtkazi.Size = New System.Drawing.Size(96, 32)
-        Me.btnOtkazi.TabIndex = 2
+        Me.btnOtkazi.TabIndex = 4
         Me.btnOtkazi.Text = "Otkazi"
         '
         'IzborFirmiForm
@@ -92,18 +129,29 @@ Partial Class IzborFirmiForm
         Me.Controls.Add(Me.btnOtkazi)
         Me.Controls.Add(Me.btnOK)
         Me.Controls.Add(Me.GridControl1)
+        Me.Controls.Add(Me.txtLozinka)
+        Me.Controls.Add(Me.lblLozinka)
+        Me.Controls.Add(Me.txtKorisnik)
+        Me.Controls.Add(Me.lblKorisnik)
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "IzborFirmiForm"
         Me.ShowIcon = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Izbor firme"
+        CType(Me.txtKorisnik.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtLozinka.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GridView1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
+        Me.PerformLayout()
 
     End Sub
 
+    Friend WithEvents lblKorisnik As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtKorisnik As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblLozinka As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtLozinka As DevExpress.XtraEditors.TextEdit
     Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
     Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents colFirmaID As DevExpress.XtraGrid.Columns.GridColumn

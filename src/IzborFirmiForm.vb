@@ -1,14 +1,33 @@
 Imports System.ServiceModel
 
 ''' <summary>
-''' Izbor firme korisnika pri prijavi i promjeni firme: lista firmi iz servisa korisnika
-''' (ShowUserCompanies), izabrana firma postaje gFirmaGUID. Otkazi ostavlja dosadasnju firmu.
+''' Prijava i izbor firme pri startu i promjeni firme: upisani korisnik i lozinka postaju
+''' gAutoLoginKorisnik i gAutoLoginPassword (lozinku provjerava AppLogin), lista firmi tog korisnika
+''' dolazi iz servisa korisnika (ShowUserCompanies), izabrana firma postaje gFirmaGUID. Otkazi
+''' ostavlja dosadasnjeg korisnika i firmu.
 ''' </summary>
 Public Class IzborFirmiForm
 
     Private Sub IzborFirmiForm_Load(sender As Object, e As EventArgs) Handles Me.Load
         btnOtkazi.Text = LR(15, 0)
-        UcitajFirme()
+        lblKorisnik.Text = LR(6, -1) 'Korisnik
+        txtKorisnik.Text = gAutoLoginKorisnik
+        txtLozinka.Text = gAutoLoginPassword
+        If gAutoLoginKorisnik <> "" Then
+            UcitajFirme()
+        Else
+            txtKorisnik.Select()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The typed user and password become the login's; the companies of that user are listed.
+    ''' </summary>
+    Friend Sub Prijava()
+        gAutoLoginKorisnik = txtKorisnik.Text.Trim
+        gAutoLoginPassword = txtLozinka.Text
+        GridControl1.DataSource = Nothing
+        If gAutoLoginKorisnik <> "" Then UcitajFirme()
     End Sub
 
     Friend Sub UcitajFirme()
@@ -47,8 +66,11 @@ Public Class IzborFirmiForm
         Return True
     End Function
 
+    ''' <summary>A user or password changed since the list was filled signs in first; otherwise the focused company is taken.</summary>
     Private Sub btnOK_Click(sender As Object, e As EventArgs) Handles btnOK.Click
-        If IzaberiFirmu() Then
+        If txtKorisnik.Text.Trim <> gAutoLoginKorisnik OrElse txtLozinka.Text <> gAutoLoginPassword Then
+            Prijava()
+        ElseIf IzaberiFirmu() Then
             DialogResult = DialogResult.OK
             Close()
         End If
