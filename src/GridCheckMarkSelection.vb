@@ -66,11 +66,13 @@ Public Class GridCheckMarkSelection
             mySelection.RemoveAt(i)
         End If
         myView.RefreshRow(rowHandle)
+        RaiseEvent Changed(Me, EventArgs.Empty)
     End Sub
 
     Public Sub ClearSelection()
         mySelection.Clear()
         myView.RefreshData()
+        RaiseEvent Changed(Me, EventArgs.Empty)
     End Sub
 
     ''' <summary>

@@ -267,7 +267,7 @@ Public Class RMKaloUpitna
         Dim br As Integer
         Dim myRed As DataRow
 
-        Dim myS As New Text.StringBuilder
+        Dim myS As New System.Text.StringBuilder
 
         ' Groups are checked before warehouses, so if both are empty only the groups warning
         ' shows.

@@ -1,0 +1,437 @@
+' Members of classRMZag that its callers use but neither piece declares: document numbers, the
+' header lists of each document kind, deletion and the small services around printing. Each one
+' calls the service operation of the same purpose, as DajMiNoviBrojIzdatnice does.
+Imports System.ServiceModel
+
+Partial Public Class classRMZag
+
+#Region "Klijenti"
+
+    Private Shared Function KlijentRM() As CloudRM.CloudRMClient
+        Dim wSVC As New CloudRM.CloudRMClient
+        wSVC.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        wSVC.ClientCredentials.UserName.Password = gAutoLoginPassword
+        wSVC.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudRM"))
+        Return wSVC
+    End Function
+
+    Private Shared Function KlijentRM4() As CloudRM4.CloudRM4Client
+        Dim wSVC As New CloudRM4.CloudRM4Client
+        wSVC.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        wSVC.ClientCredentials.UserName.Password = gAutoLoginPassword
+        wSVC.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudRM4"))
+        Return wSVC
+    End Function
+
+    Private Shared Function KlijentRMServisi() As CloudRMServisi.CloudRMServisiClient
+        Dim wSVC As New CloudRMServisi.CloudRMServisiClient
+        wSVC.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        wSVC.ClientCredentials.UserName.Password = gAutoLoginPassword
+        wSVC.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudRMServisi"))
+        Return wSVC
+    End Function
+
+#End Region
+
+#Region "Brojevi dokumenata"
+
+    ''' <summary>The number the next invoice of the warehouse and kind gets in that year ("000001" when offline or on error).</summary>
+    Friend Function DajMiNoviBrojFakture(ByVal Skladiste As Short, ByVal Godina As Short, ByVal VD As Short, Optional ByVal isFU As Boolean = False, Optional ByVal RRPrefix As String = "") As String
+        Dim rez1 As String = "000001"
+        If gOnlineOffLine = 1 Then
+            Dim wSVC As CloudRM.CloudRMClient = KlijentRM()
+            Try
+                rez1 = wSVC.DajMiNoviBrojFakture(gFirmaGUID, Skladiste, Godina, VD, isFU, RRPrefix)
+                wSVC.Close()
+            Catch ex As Exception
+                wSVC.Abort()
+                Call GlobalServiceMessage(Me.GetType().Name + "-" + System.Reflection.MethodInfo.GetCurrentMethod().Name, ex.ToString)
+            End Try
+        End If
+        Return rez1
+    End Function
+
+    ''' <summary>The number the next document of the warehouse and kind gets in that year ("000001" when offline or on error).</summary>
+    Friend Function DajMiNoviBrojDokumenta(ByVal Skladiste As Short, ByVal Godina As Short, ByVal VD As Short) As String
+        Dim rez1 As String = "000001"
+        If gOnlineOffLine = 1 Then
+            Dim wSVC As CloudRM.CloudRMClient = KlijentRM()
+            Try
+                rez1 = wSVC.DajMiNoviBrojDokumenta(gFirmaGUID, Skladiste, Godina, VD)
+                wSVC.Close()
+            Catch ex As Exception
+                wSVC.Abort()
+                Call GlobalServiceMessage(Me.GetType().Name + "-" + System.Reflection.MethodInfo.GetCurrentMethod().Name, ex.ToString)
+            End Try
+        End If
+        Return rez1
+    End Function
+
+    ''' <summary>True when another document of the warehouse, kind and year (not the header ZagID) already has this number.</summary>
+    Friend Function DaLiFakturaSaOvimBrojemVecPostoji(ByVal Skladiste As Short, ByVal ZagID As Integer, ByVal BrojDokumenta As String, ByVal Godina As Short, ByVal VD As Short) As Boolean
+        Dim cnt As Short = 0
+        Dim wSVC As CloudRM.CloudRMClient = KlijentRM()
+        Try
+            cnt = wSVC.DaLiFakturaSaOvimBrojemVecPostoji(gFirmaGUID, Skladiste, ZagID, BrojDokumenta, Godina, VD)
+            wSVC.Close()
+        Catch ex As Exception
+            wSVC.Abort()
+            Call GlobalServiceMessage(Me.GetType().Name + "-" + System.Reflection.MethodInfo.GetCurrentMethod().Name, ex.ToString)
+        End Try
+        Return cnt > 0
+    End Function
+
+    ''' <summary>How many documents already carry this supplier invoice number (ZagID excluded).</summary>
+    Friend Function DaLiUlaznaFakturaVecPostoji(ByVal Skladiste As Short, ByVal ZagID As Integer, ByVal BrojFakture As String, ByVal Partner As String, ByVal Godina As Short, ByVal VD As Short, ByVal BrojKalk As String) As Short
+        Dim cnt As Short = 0
+        Dim wSVC As CloudRM.CloudRMClient = KlijentRM()
+        Try
+            cnt = wSVC.DaLiUlaznaFakturaVecPostoji(gFirmaGUID, Skladiste, ZagID, BrojFakture, Partner, Godina, VD, BrojKalk)
+            wSVC.Close()
+        Catch ex As Exception
+            wSVC.Abort()
+            Call GlobalServiceMessage(Me.GetType().Name + "-" + System.Reflection.MethodInfo.GetCurrentMethod().Name, ex.ToString)
+        End Try
+        Return cnt
+    End Function
+
+    ''' <summary>How many costings already carry this supplier invoice number (ZagID excluded).</summary>
+    Friend Function DaLiKalkulacijaOveFaktureVecPostoji(ByVal Skladiste As Short, ByVal ZagID As Integer, ByVal BrojFakture As String, ByVal Dobavljac As String, ByVal Godina As Short, ByVal VD As Short, ByVal BrojKalk As String) As Short
+        Dim cnt As Short = 0
+        Dim wSVC As CloudRM.CloudRMClient = KlijentRM()
+        Try
+            cnt = wSVC.DaLiKalkulacijaOveFaktureVecPostoji(gFirmaGUID, Skladiste, ZagID, BrojFakture, Dobavljac, Godina, VD, BrojKalk)
+            wSVC.Close()
+        Catch ex As Exception
+            wSVC.Abort()
+            Call GlobalServiceMessage(Me.GetType().Name + "-" + System.Reflection.MethodInfo.GetCurrentMethod().Name, ex.ToString)
+        End Try
+        Return cnt
+    End Function
+
+#End Region
+
+#Region "Godine"
+
+    ''' <summary>
+    ''' Reads the years that hold documents of kind P09_RMZ_VD (DD, Naziv) and hands the table to
+    ''' CallClientCallback on ClientForm's thread; runs on a background thread.
+    ''' </summary>
+    Friend Sub PopulateCBOGodina()
+        Dim wSVC As CloudRM.CloudRMClient = KlijentRM()
+        Try
+            Dim ds As DataSet = wSVC.PopulateCBOGodina(gFirmaGUID, gLanguage, P09_RMZ_VD)
+            wSVC.Close()
+            If ds IsNot Nothing AndAlso ds.Tables.Count > 0 Then VratiGodine(ds.Tables(0))
+        Catch ex As Exception
+            wSVC.Abort()
+            Call GlobalServiceMessage(Me.GetType().Name + "-" + System.Reflection.MethodInfo.GetCurrentMethod().Name, ex.ToString)
+        End Try
+    End Sub
+
+    ''' <summary>As PopulateCBOGodina, with the years only.</summary>
+    Friend Sub PopulateCBOGodinaSamoGodine()
+        Dim wSVC As CloudRM.CloudRMClient = KlijentRM()
+        Try
+            Dim ds As DataSet = wSVC.PopulateCBOGodinaSamoGodine(gFirmaGUID, gLanguage, P09_RMZ_VD)
+            wSVC.Close()
+            If ds IsNot Nothing AndAlso ds.Tables.Count > 0 Then VratiGodine(ds.Tables(0))
+        Catch ex As Exception
+            wSVC.Abort()
+            Call GlobalServiceMessage(Me.GetType().Name + "-" + System.Reflection.MethodInfo.GetCurrentMethod().Name, ex.ToString)
+        End Try
+    End Sub
+
+    Private Sub VratiGodine(ByVal dt As DataTable)
+        If _CallCallback Is Nothing Then Exit Sub
+        If _ClientForm IsNot Nothing Then
+            _ClientForm.Invoke(_CallCallback, dt)
+        Else
+            _CallCallback.Invoke(dt)
+        End If
+    End Sub
+
+#End Region
+
+#Region "Zaglavlja po vrstama"
+
+    ''' <summary>
+    ''' The headers of one document kind of the warehouse Konto: Vrsta 0 the journal, otherwise
+    ''' the period in Godina/Mjesec, as the screens pass them. An answer from the service is shown
+    ''' as an error; an empty table comes back then.
+    ''' </summary>
+    Friend Shared Function PopulateGridZagFakt(ByVal Konto As String, ByVal VD As Short, ByVal Vrsta As Short, ByVal Godina As Short, ByVal Mjesec As Short) As DataTable
+        Dim dt As New DataTable("Zaglavlja")
+        Dim IsZip As Boolean = False
+        Dim Odgovor As String = ""
+        Dim wSVC As CloudRM4.CloudRM4Client = KlijentRM4()
+        Try
+            Dim bajtovi() As Byte = wSVC.PopulateGridFaktZagByte(gFirmaGUID, Godina, Konto, Mjesec, VD, Vrsta, GetUser.UserID, "", IsZip, Odgovor)
+            wSVC.Close()
+            If Not String.IsNullOrWhiteSpace(Odgovor) Then
+                ErrorMessage(Odgovor)
+            ElseIf bajtovi IsNot Nothing AndAlso bajtovi.Length > 0 Then
+                Dim ds As DataSet
+                If IsZip Then
+                    ds = UnZip_MS_HDD(New IO.MemoryStream(bajtovi))
+                Else
+                    ds = New DataSet
+                    ds.ReadXml(New IO.MemoryStream(bajtovi), XmlReadMode.ReadSchema)
+                End If
+                If ds.Tables.Count > 0 Then dt = ds.Tables(0)
+            End If
+        Catch ex As Exception
+            wSVC.Abort()
+            Call GlobalServiceMessage("classRMZag-PopulateGridZagFakt", ex.ToString)
+        End Try
+        Return dt
+    End Function
+
+    Friend Shared Function PopulateGridZagKalk(ByVal Konto As String, ByVal VD As Short, ByVal Vrsta As Short, ByVal Godina As Short, ByVal Mjesec As Short) As DataTable
+        Dim dt As DataTable = Nothing
+        Dim sMessage As String = ""
+        Dim wSVC As CloudRM.CloudRMClient = KlijentRM()
+        Try
+            dt = wSVC.PopulateGridKalkZag(gFirmaGUID, Godina, Konto, Mjesec, VD, Vrsta, GetUser.UserID, sMessage)
+            wSVC.Close()
+        Catch ex As Exception
+            wSVC.Abort()
+            Call GlobalServiceMessage("classRMZag-PopulateGridZagKalk", ex.ToString)
+        End Try
+        Return ZaglavljaIliPoruka(dt, sMessage)
+    End Function
+
+    Friend Shared Function PopulateGridUlazneFaktureZag(ByVal Konto As String, ByVal VD As Short, ByVal Vrsta As Short, ByVal Godina As Short, ByVal Mjesec As Short) As DataTable
+        Dim dt As DataTable = Nothing
+        Dim sMessage As String = ""
+        Dim wSVC As CloudRM.CloudRMClient = KlijentRM()
+        Try
+            dt = wSVC.PopulateGridUlazneFaktureZag(gFirmaGUID, Godina, Konto, Mjesec, VD, Vrsta, GetUser.UserID, sMessage)
+            wSVC.Close()
+        Catch ex As Exception
+            wSVC.Abort()
+            Call GlobalServiceMessage("classRMZag-PopulateGridUlazneFaktureZag", ex.ToString)
+        End Try
+        Return ZaglavljaIliPoruka(dt, sMessage)
+    End Function
+
+    Friend Shared Function PopulateGridZagNarKupaca(ByVal Konto As String, ByVal VD As Short, ByVal Vrsta As Short, ByVal Godina As Short, ByVal Mjesec As Short) As DataTable
+        Dim dt As DataTable = Nothing
+        Dim sMessage As String = ""
+        Dim wSVC As CloudRM.CloudRMClient = KlijentRM()
+        Try
+            dt = wSVC.PopulateGridNarKupacaZag(gFirmaGUID, Godina, Konto, Mjesec, VD, Vrsta, GetUser.UserID, sMessage)
+            wSVC.Close()
+        Catch ex As Exception
+            wSVC.Abort()
+            Call GlobalServiceMessage("classRMZag-PopulateGridZagNarKupaca", ex.ToString)
+        End Try
+        Return ZaglavljaIliPoruka(dt, sMessage)
+    End Function
+
+    Friend Shared Function PopulateGridZagRN(ByVal Konto As String, ByVal VD As Short, ByVal Vrsta As Short, ByVal Godina As Short, ByVal Mjesec As Short) As DataTable
+        Dim dt As DataTable = Nothing
+        Dim sMessage As String = ""
+        Dim wSVC As CloudRM.CloudRMClient = KlijentRM()
+        Try
+            dt = wSVC.PopulateGridRNZag(gFirmaGUID, Godina, Konto, Mjesec, VD, Vrsta, GetUser.UserID, sMessage)
+            wSVC.Close()
+        Catch ex As Exception
+            wSVC.Abort()
+            Call GlobalServiceMessage("classRMZag-PopulateGridZagRN", ex.ToString)
+        End Try
+        Return ZaglavljaIliPoruka(dt, sMessage)
+    End Function
+
+    Friend Shared Function PopulateGridZagPrijenosnice(ByVal Konto As String, ByVal VD As Short, ByVal Vrsta As Short, ByVal Godina As Short, ByVal Mjesec As Short) As DataTable
+        Dim dt As DataTable = Nothing
+        Dim sMessage As String = ""
+        Dim wSVC As CloudRM4.CloudRM4Client = KlijentRM4()
+        Try
+            dt = wSVC.PopulateGridPrijenosniceZag(gFirmaGUID, Godina, Konto, Mjesec, VD, Vrsta, GetUser.UserID, "", sMessage)
+            wSVC.Close()
+        Catch ex As Exception
+            wSVC.Abort()
+            Call GlobalServiceMessage("classRMZag-PopulateGridZagPrijenosnice", ex.ToString)
+        End Try
+        Return ZaglavljaIliPoruka(dt, sMessage)
+    End Function
+
+    Friend Shared Function PopulateGridZagOstali(ByVal Konto As String, ByVal VD As Short, ByVal Vrsta As Short, ByVal Godina As Short, ByVal Mjesec As Short) As DataTable
+        Dim dt As DataTable = Nothing
+        Dim sOdgovor As String = ""
+        Dim wSVC As CloudRMServisi.CloudRMServisiClient = KlijentRMServisi()
+        Try
+            dt = wSVC.PopulateGridOstaliZag(gFirmaGUID, Godina, Konto, Mjesec, VD, Vrsta, GetUser.UserID, sOdgovor)
+            wSVC.Close()
+        Catch ex As Exception
+            wSVC.Abort()
+            Call GlobalServiceMessage("classRMZag-PopulateGridZagOstali", ex.ToString)
+        End Try
+        Return ZaglavljaIliPoruka(dt, sOdgovor)
+    End Function
+
+    Friend Shared Function PopulateGridZagNivInv(ByVal Konto As String, ByVal VD As Short, ByVal Vrsta As Short, ByVal Godina As Short, ByVal Mjesec As Short) As DataTable
+        Dim dt As DataTable = Nothing
+        Dim sOdgovor As String = ""
+        Dim wSVC As CloudRMServisi.CloudRMServisiClient = KlijentRMServisi()
+        Try
+            dt = wSVC.PopulateGridNivInvZag(gFirmaGUID, Godina, Konto, Mjesec, VD, Vrsta, GetUser.UserID, sOdgovor)
+            wSVC.Close()
+        Catch ex As Exception
+            wSVC.Abort()
+            Call GlobalServiceMessage("classRMZag-PopulateGridZagNivInv", ex.ToString)
+        End Try
+        Return ZaglavljaIliPoruka(dt, sOdgovor)
+    End Function
+
+    ''' <summary>The service work orders: they belong to no warehouse, so the service gets an empty one.</summary>
+    Friend Shared Function PopulateGridZagRNServisa(ByVal VD As Short, ByVal Vrsta As Short, ByVal Godina As Short, ByVal Mjesec As Short) As DataTable
+        Dim dt As DataTable = Nothing
+        Dim sOdgovor As String = ""
+        Dim wSVC As CloudRMServisi.CloudRMServisiClient = KlijentRMServisi()
+        Try
+            dt = wSVC.PopulateGridRNServisiZag(gFirmaGUID, Godina, "", Mjesec, VD, Vrsta, GetUser.UserID, sOdgovor)
+            wSVC.Close()
+        Catch ex As Exception
+            wSVC.Abort()
+            Call GlobalServiceMessage("classRMZag-PopulateGridZagRNServisa", ex.ToString)
+        End Try
+        Return ZaglavljaIliPoruka(dt, sOdgovor)
+    End Function
+
+    ''' <summary>The norm headers of one kind (ID as the caller passes it).</summary>
+    Friend Shared Function PopulateGridNormativiZag(ByVal ID As Integer) As DataTable
+        Dim dt As DataTable = Nothing
+        Dim sOdgovor As String = ""
+        Dim wSVC As CloudRMServisi.CloudRMServisiClient = KlijentRMServisi()
+        Try
+            dt = wSVC.PopulateGridNormativiZag(gFirmaGUID, ID, sOdgovor)
+            wSVC.Close()
+        Catch ex As Exception
+            wSVC.Abort()
+            Call GlobalServiceMessage("classRMZag-PopulateGridNormativiZag", ex.ToString)
+        End Try
+        Return ZaglavljaIliPoruka(dt, sOdgovor)
+    End Function
+
+    ''' <summary>A service answer is shown as an error; Nothing becomes an empty table.</summary>
+    Private Shared Function ZaglavljaIliPoruka(ByVal dt As DataTable, ByVal poruka As String) As DataTable
+        If Not String.IsNullOrWhiteSpace(poruka) Then ErrorMessage(poruka)
+        If dt Is Nothing Then dt = New DataTable("Zaglavlja")
+        Return dt
+    End Function
+
+#End Region
+
+#Region "Fakture"
+
+    ''' <summary>Writes the fiscal receipt number the printer gave into the invoice header FazID.</summary>
+    Friend Shared Sub Faktura_UbaciBF(ByVal FazID As Integer, ByVal BF As String)
+        Dim wSVC As CloudRM.CloudRMClient = KlijentRM()
+        Try
+            wSVC.Fakture_UbaciBF(gFirmaGUID, FazID, BF)
+            wSVC.Close()
+        Catch ex As Exception
+            wSVC.Abort()
+            Call GlobalServiceMessage("classRMZag-Faktura_UbaciBF", ex.ToString)
+        End Try
+    End Sub
+
+    ''' <summary>The payment lines (ways of payment) of the invoice ZagID, for printing.</summary>
+    Friend Shared Function Faktura_NP_Direkt(ByVal ZagID As Integer) As DataTable
+        Dim dt As DataTable = Nothing
+        Dim sMessage As String = ""
+        Dim wSVC As CloudRM.CloudRMClient = KlijentRM()
+        Try
+            dt = wSVC.Faktura_NP(gFirmaGUID, ZagID, sMessage)
+            wSVC.Close()
+        Catch ex As Exception
+            wSVC.Abort()
+            Call GlobalServiceMessage("classRMZag-Faktura_NP_Direkt", ex.ToString)
+        End Try
+        If Not String.IsNullOrWhiteSpace(sMessage) Then ErrorMessage(sMessage)
+        Return dt
+    End Function
+
+    ''' <summary>
+    ''' How many lines the saved document ID has (the caller compares it with the lines on
+    ''' screen); Stavke gets the quantity total the service counts.
+    ''' </summary>
+    Friend Shared Function KontrolaPrinta(ByVal ID As Integer, ByRef Stavke As Decimal) As Integer
+        Dim cnt As Integer = 0
+        Dim wSVC As CloudRM.CloudRMClient = KlijentRM()
+        Try
+            cnt = wSVC.KontrolaPrinta(gFirmaGUID, ID, Stavke)
+            wSVC.Close()
+        Catch ex As Exception
+            wSVC.Abort()
+            Call GlobalServiceMessage("classRMZag-KontrolaPrinta", ex.ToString)
+        End Try
+        Return cnt
+    End Function
+
+    ''' <summary>How many advance invoices the partner has in the warehouse up to that day.</summary>
+    Friend Function PostojiLiAvansnaFaktura(ByVal Skladiste As Short, ByVal Partner As String, ByVal NaDan As Date) As Short
+        Dim cnt As Short = 0
+        Dim wSVC As CloudRM.CloudRMClient = KlijentRM()
+        Try
+            cnt = wSVC.PostojiLiAvansnaFaktura(gFirmaGUID, Skladiste, Partner, NaDan)
+            wSVC.Close()
+        Catch ex As Exception
+            wSVC.Abort()
+            Call GlobalServiceMessage(Me.GetType().Name + "-" + System.Reflection.MethodInfo.GetCurrentMethod().Name, ex.ToString)
+        End Try
+        Return cnt
+    End Function
+
+    ''' <summary>The partner's advance invoices in the warehouse up to that day.</summary>
+    Friend Shared Function ListaAvansnihFakturaZaPartnera(ByVal Partner As String, ByVal NaDan As Date, ByVal Skladiste As Short) As DataTable
+        Dim ds As DataSet = Nothing
+        Dim wSVC As CloudRM.CloudRMClient = KlijentRM()
+        Try
+            ds = wSVC.ListaAvansnihFakturaZaPartnera(gFirmaGUID, Skladiste, Partner, NaDan)
+            wSVC.Close()
+        Catch ex As Exception
+            wSVC.Abort()
+            Call GlobalServiceMessage("classRMZag-ListaAvansnihFakturaZaPartnera", ex.ToString)
+        End Try
+        If ds IsNot Nothing AndAlso ds.Tables.Count > 0 Then Return ds.Tables(0)
+        Return Nothing
+    End Function
+
+#End Region
+
+#Region "Brisanje"
+
+    ''' <summary>Deletes the headers listed in nizID (comma-separated) of kind VD; a refusal from the service is shown.</summary>
+    Friend Shared Sub Delete(ByVal nizID As String, ByVal bImaDDC As Boolean, ByVal VD As Short)
+        Dim odgovor As String = ""
+        Dim wSVC As CloudRM.CloudRMClient = KlijentRM()
+        Try
+            odgovor = wSVC.DeleteZag(gFirmaGUID, nizID, bImaDDC, VD)
+            wSVC.Close()
+        Catch ex As Exception
+            wSVC.Abort()
+            Call GlobalServiceMessage("classRMZag-Delete", ex.ToString)
+        End Try
+        If Not String.IsNullOrWhiteSpace(odgovor) Then ErrorMessage(odgovor)
+    End Sub
+
+    ''' <summary>Deletes the invoices listed in nizID (comma-separated); a refusal from the service is shown.</summary>
+    Friend Shared Sub DeleteFaktVise(ByVal nizID As String, ByVal bImaDDC As Boolean)
+        Dim odgovor As String = ""
+        Dim wSVC As CloudRM.CloudRMClient = KlijentRM()
+        Try
+            odgovor = wSVC.DeleteZagFaktVise(gFirmaGUID, nizID, bImaDDC)
+            wSVC.Close()
+        Catch ex As Exception
+            wSVC.Abort()
+            Call GlobalServiceMessage("classRMZag-DeleteFaktVise", ex.ToString)
+        End Try
+        If Not String.IsNullOrWhiteSpace(odgovor) Then ErrorMessage(odgovor)
+    End Sub
+
+#End Region
+
+End Class
