@@ -153,7 +153,7 @@ Partial Public Class ArtikliForm
                 Exit Sub
             ElseIf imgArtikal.Image.Width > 300 Then
                 visina = imgArtikal.Image.Width / 300
-                myBMP = New Bitmap(imgArtikal.Image.Width / visina, imgArtikal.Image.Height / visina)
+                myBMP = New Bitmap(CInt(imgArtikal.Image.Width / visina), CInt(imgArtikal.Image.Height / visina))
                 Using g As Graphics = Graphics.FromImage(myBMP)
                     g.DrawImage(imgArtikal.Image, 0, 0, myBMP.Width, myBMP.Height)
                 End Using
@@ -170,7 +170,7 @@ Partial Public Class ArtikliForm
                 memStream.Dispose()
             Else
                 visina = 1
-                myBMP = New Bitmap(imgArtikal.Image.Width / visina, imgArtikal.Image.Height / visina)
+                myBMP = New Bitmap(CInt(imgArtikal.Image.Width / visina), CInt(imgArtikal.Image.Height / visina))
                 Using g As Graphics = Graphics.FromImage(myBMP)
                     g.DrawImage(imgArtikal.Image, 0, 0, myBMP.Width, myBMP.Height)
                 End Using
@@ -190,7 +190,7 @@ Partial Public Class ArtikliForm
             ' The previous stream was closed in both branches above, so each size needs a new one.
             memStream = New MemoryStream()
             visina = imgArtikal.Image.Width / 100
-            myBMP = New Bitmap(imgArtikal.Image.Width / visina, imgArtikal.Image.Height / visina)
+            myBMP = New Bitmap(CInt(imgArtikal.Image.Width / visina), CInt(imgArtikal.Image.Height / visina))
             Using g As Graphics = Graphics.FromImage(myBMP)
                 g.DrawImage(imgArtikal.Image, 0, 0, myBMP.Width, myBMP.Height)
             End Using
@@ -208,7 +208,7 @@ Partial Public Class ArtikliForm
 
             memStream = New MemoryStream()
             visina = imgArtikal.Image.Width / 50
-            myBMP = New Bitmap(imgArtikal.Image.Width / visina, imgArtikal.Image.Height / visina)
+            myBMP = New Bitmap(CInt(imgArtikal.Image.Width / visina), CInt(imgArtikal.Image.Height / visina))
             Using g As Graphics = Graphics.FromImage(myBMP)
                 g.DrawImage(imgArtikal.Image, 0, 0, myBMP.Width, myBMP.Height)
             End Using

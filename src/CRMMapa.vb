@@ -303,8 +303,8 @@ Public Class CRMMapa
             stopDate = CDate(deDodatuma.EditValue)
             ' The dates are widened to whole days, from 00:00:00 on the start day to 23:59:59 on
             ' the stop day, so visits on the stop date are included.
-            startDate = New DateTime(Year(startDate), Month(startDate), Day(startDate), 0, 0, 0)
-            stopDate = New DateTime(Year(stopDate), Month(stopDate), Day(stopDate), 23, 59, 59)
+            startDate = New DateTime(Year(startDate), Month(startDate), DateAndTime.Day(startDate), 0, 0, 0)
+            stopDate = New DateTime(Year(stopDate), Month(stopDate), DateAndTime.Day(stopDate), 23, 59, 59)
 
             ' If this call throws, dtPosjete keeps the table it already held. The loop below then
             ' runs again over the previous results, or over zero rows the first time, because the
@@ -557,8 +557,8 @@ Public Class CRMMapa
         Try
             startDate = CDate(deOdDatuma.EditValue)
             stopDate = CDate(deDodatuma.EditValue)
-            startDate = New DateTime(Year(startDate), Month(startDate), Day(startDate), 0, 0, 0)
-            stopDate = New DateTime(Year(stopDate), Month(stopDate), Day(stopDate), 23, 59, 59)
+            startDate = New DateTime(Year(startDate), Month(startDate), DateAndTime.Day(startDate), 0, 0, 0)
+            stopDate = New DateTime(Year(stopDate), Month(stopDate), DateAndTime.Day(stopDate), 23, 59, 59)
             data_krt = Ws5.Mape_Tacke_User_Datum(gFirmaGUID, LookUpKomercijalisti.EditValue, startDate, stopDate)
             Ws5.Close()
         Catch ex As Exception

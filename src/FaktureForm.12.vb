@@ -154,7 +154,7 @@ Partial Public Class FaktureForm
             End If
             If ctl.Name = "deDatum" Then
                 ProvjeriTekucuGodinu(ctl.EditValue)
-                deDPO.EditValue = DateAdd(DateInterval.Day, txtDpoDani.Text, deDatum.EditValue)
+                deDPO.EditValue = DateAdd(DateInterval.Day, CDbl(txtDpoDani.Text), deDatum.EditValue)
 
             ElseIf ctl.Name = "deDPO" Then
 
@@ -171,7 +171,7 @@ Partial Public Class FaktureForm
             ctl.Text = "0"
         End If
         If Me.deDatum.EditValue <> Nothing Then
-            deDPO.EditValue = DateAdd(DateInterval.Day, txtDpoDani.Text, deDatum.EditValue)
+            deDPO.EditValue = DateAdd(DateInterval.Day, CDbl(txtDpoDani.Text), deDatum.EditValue)
         End If
     End Sub
 

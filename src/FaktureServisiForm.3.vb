@@ -293,7 +293,7 @@ Partial Public Class FaktureServisiForm
             End If
             If ctl.Name = "deDatum" Then
                 ProvjeriTekucuGodinu(ctl.EditValue)
-                deDPO.EditValue = DateAdd(DateInterval.Day, txtDpoDani.Text, deDatum.EditValue)
+                deDPO.EditValue = DateAdd(DateInterval.Day, CDbl(txtDpoDani.Text), deDatum.EditValue)
 
             ElseIf ctl.Name = "deDPO" Then
 
@@ -310,7 +310,7 @@ Partial Public Class FaktureServisiForm
             ctl.Text = "0"
         End If
         If Me.deDatum.EditValue <> Nothing Then
-            deDPO.EditValue = DateAdd(DateInterval.Day, txtDpoDani.Text, deDatum.EditValue)
+            deDPO.EditValue = DateAdd(DateInterval.Day, CDbl(txtDpoDani.Text), deDatum.EditValue)
         End If
     End Sub
 

@@ -735,7 +735,7 @@ Public Class FiskalnePostavkeForm
         Dim odStr As String, doStr As String, dDD As String, mMM As String, yYY As String
         ' Each date becomes ddMMyy. Day 5 and month 3 give 0503, followed by the last two digits
         ' of the year.
-        dDD = Day(odDat).ToString
+        dDD = DateAndTime.Day(odDat).ToString
         If dDD.Length = 1 Then dDD = "0" & dDD
         mMM = Month(odDat).ToString
         If mMM.Length = 1 Then mMM = "0" & mMM
@@ -743,7 +743,7 @@ Public Class FiskalnePostavkeForm
         If yYY.Length = 4 Then yYY = yYY.Substring(2)
         odStr = dDD & mMM & yYY
 
-        dDD = Day(doDat).ToString
+        dDD = DateAndTime.Day(doDat).ToString
         If dDD.Length = 1 Then dDD = "0" & dDD
         mMM = Month(doDat).ToString
         If mMM.Length = 1 Then mMM = "0" & mMM
@@ -928,7 +928,7 @@ Public Class FiskalnePostavkeForm
 
 #Region "F-Link"
     Private Sub PeriodicniIzvjestaj_FLINK()
-        Dim dan As String = Day(dePeriodicniOd.EditValue).ToString
+        Dim dan As String = DateAndTime.Day(dePeriodicniOd.EditValue).ToString
         If dan.Length = 1 Then dan = "0" & dan
         Dim mjesec As String = Month(dePeriodicniOd.EditValue).ToString
         If mjesec.Length = 1 Then mjesec = "0" & mjesec
@@ -937,7 +937,7 @@ Public Class FiskalnePostavkeForm
         godina = godina.Substring(2)
         Dim par As String = dan & mjesec & godina
 
-        dan = Day(dePeriodicniDo.EditValue).ToString
+        dan = DateAndTime.Day(dePeriodicniDo.EditValue).ToString
         If dan.Length = 1 Then dan = "0" & dan
         mjesec = Month(dePeriodicniDo.EditValue).ToString
         If mjesec.Length = 1 Then mjesec = "0" & mjesec
@@ -1057,7 +1057,7 @@ Public Class FiskalnePostavkeForm
     Private Sub PeriodicniIzvjestaj_HCP(ByVal odDat As DateTime, ByVal doDat As DateTime)
         'Konvertuj OD u format ddMMyy
         Dim odStr As String, doStr As String, dDD As String, mMM As String, yYY As String
-        dDD = Day(odDat).ToString
+        dDD = DateAndTime.Day(odDat).ToString
         If dDD.Length = 1 Then dDD = "0" & dDD
         mMM = Month(odDat).ToString
         If mMM.Length = 1 Then mMM = "0" & mMM
@@ -1065,7 +1065,7 @@ Public Class FiskalnePostavkeForm
         If yYY.Length = 4 Then yYY = yYY.Substring(2)
         odStr = dDD & mMM & yYY
 
-        dDD = Day(doDat).ToString
+        dDD = DateAndTime.Day(doDat).ToString
         If dDD.Length = 1 Then dDD = "0" & dDD
         mMM = Month(doDat).ToString
         If mMM.Length = 1 Then mMM = "0" & mMM
@@ -1123,7 +1123,7 @@ Public Class FiskalnePostavkeForm
 
         'Konvertuj OD u format ddMMyy
         Dim odStr As String, doStr As String, dDD As String, mMM As String, yYY As String
-        dDD = Day(odDat).ToString
+        dDD = DateAndTime.Day(odDat).ToString
         If dDD.Length = 1 Then dDD = "0" & dDD
         mMM = Month(odDat).ToString
         If mMM.Length = 1 Then mMM = "0" & mMM
@@ -1148,7 +1148,7 @@ Public Class FiskalnePostavkeForm
 
         ' The end date string is built after the clamp above, so a future end date is sent as
         ' today's date.
-        dDD = Day(doDat).ToString
+        dDD = DateAndTime.Day(doDat).ToString
         If dDD.Length = 1 Then dDD = "0" & dDD
         mMM = Month(doDat).ToString
         If mMM.Length = 1 Then mMM = "0" & mMM

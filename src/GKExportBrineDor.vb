@@ -570,7 +570,7 @@ Public Class GKExportBrineDor
     Private Function PripremiFileNameDatum(Datum As Date) As String
         Dim Godina As String = Year(Datum)
         Dim Mjesec As String = Month(Datum).ToString.PadLeft(2, "0"c)
-        Dim Dan As String = Day(Datum).ToString.PadLeft(2, "0"c)
+        Dim Dan As String = DateAndTime.Day(Datum).ToString.PadLeft(2, "0"c)
         Return Godina & Mjesec & Dan
     End Function
 

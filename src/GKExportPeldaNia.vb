@@ -71,7 +71,7 @@ Public Class GKExportPeldaNia
     ''' </summary>
     Private Function PripremiFileNameDatum(ByVal Datum As Date) As String
         Dim retVal As String = ""
-        Dim nGodina As String = Year(Datum), nMjesec As String = Month(Datum).ToString.PadLeft(2, "0"), nDan As String = Day(Datum).ToString.PadLeft(2, "0")
+        Dim nGodina As String = Year(Datum), nMjesec As String = Month(Datum).ToString.PadLeft(2, "0"), nDan As String = DateAndTime.Day(Datum).ToString.PadLeft(2, "0")
         retVal = nGodina & nMjesec & nDan
         Return retVal
     End Function

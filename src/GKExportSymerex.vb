@@ -407,7 +407,7 @@ Public Class GKExportSymerex
         Dim datumAnalitike As Date = FormatDateTime(Now, DateFormat.ShortDate)
         Dim godina As String = Year(datumAnalitike)
         Dim mjesec As String = Month(datumAnalitike).ToString.PadLeft(2, "0"c)
-        Dim dan As String = Day(datumAnalitike).ToString.PadLeft(2, "0"c)
+        Dim dan As String = DateAndTime.Day(datumAnalitike).ToString.PadLeft(2, "0"c)
         Return godina & mjesec & dan
     End Function
 
@@ -476,7 +476,7 @@ Public Class GKExportSymerex
         ' The date is written as year-month-day with month and day padded to two digits, so the
         ' third of May becomes "-05-03". The editor's minimum value is in 1999, so the year has
         ' four digits.
-        Dim datum As String = Year(CDate(deDatumAnalitike.EditValue)).ToString & "-" & Month(CDate(deDatumAnalitike.EditValue)).ToString.PadLeft(2, "0"c) & "-" & Day(CDate(deDatumAnalitike.EditValue)).ToString.PadLeft(2, "0"c)
+        Dim datum As String = Year(CDate(deDatumAnalitike.EditValue)).ToString & "-" & Month(CDate(deDatumAnalitike.EditValue)).ToString.PadLeft(2, "0"c) & "-" & DateAndTime.Day(CDate(deDatumAnalitike.EditValue)).ToString.PadLeft(2, "0"c)
 
         cf = cf & "|" & datum
 

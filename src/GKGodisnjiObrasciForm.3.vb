@@ -241,7 +241,7 @@ Partial Public Class GKGodisnjiObrasciForm
         Sheet1.Cells("G12").Value = txtKantonalniPU.Text
         ' Writes the start date as day and month without leading zeros, e.g. "1.1." for 1 January.
         ' H13 uses the current culture's short date format.
-        Sheet1.Cells("G13").Value = Day(dePeriodOd.EditValue) & "." & Month(dePeriodOd.EditValue) & "."
+        Sheet1.Cells("G13").Value = DateAndTime.Day(dePeriodOd.EditValue) & "." & Month(dePeriodOd.EditValue) & "."
         Sheet1.Cells("H13").Value = FormatDateTime(dePeriodDo.EditValue, DateFormat.ShortDate)
         Sheet1.Cells("G14").Value = txtBrojPJ.Text
         ProgressBar.PerformStep()

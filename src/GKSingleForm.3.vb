@@ -243,7 +243,7 @@ Partial Public Class GKSingleForm
             Exit Sub
         End If
 
-        Dim newDate As Date = DateAdd(DateInterval.Day, txtDPODani.Text, CDate(deDatumDok.Text))
+        Dim newDate As Date = DateAdd(DateInterval.Day, CDbl(txtDPODani.Text), CDate(deDatumDok.Text))
         deDPODatum.EditValue = FMDT(newDate, DateFormat.ShortDate)
     End Sub
 
@@ -267,7 +267,7 @@ Partial Public Class GKSingleForm
         If DirectCast(sender, DevExpress.XtraEditors.DateEdit).Text = "" Then Exit Sub
 
         If txtDPODani.Text <> "" Then
-            Dim newDate As Date = DateAdd(DateInterval.Day, txtDPODani.Text, CDate(deDatumDok.Text))
+            Dim newDate As Date = DateAdd(DateInterval.Day, CDbl(txtDPODani.Text), CDate(deDatumDok.Text))
             deDPODatum.Text = FormatDateTime(newDate, DateFormat.ShortDate)
         End If
     End Sub

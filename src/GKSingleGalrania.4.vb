@@ -137,7 +137,7 @@ Partial Public Class GKSingleGalrania
 
                 ' The due date is the document date plus the typed days. For example, document
                 ' date 1 March with 30 days gives 31 March.
-                newDate = DateAdd(DateInterval.Day, CStr(txtDPODani.Text), CDate(deDatumDok.Text))
+                newDate = DateAdd(DateInterval.Day, CDbl(txtDPODani.Text), CDate(deDatumDok.Text))
                 deDPODatum.Text = FormatDateTime(newDate, DateFormat.ShortDate)
             End If
         End If

@@ -375,7 +375,7 @@ Partial Public Class InventuraForm
         If GVZag.FocusedRowHandle = Integer.MinValue Or GVZag.FocusedRowHandle = GridControl.AutoFilterRowHandle Then Exit Sub
         If GVSta.RowCount = 0 Then Exit Sub
         Dim DTE(4) As String
-        DTE(0) = Day(GVZag.GetFocusedRowCellValue(colRMZ_DATDOK)).ToString 'izmjena to_string
+        DTE(0) = DateAndTime.Day(GVZag.GetFocusedRowCellValue(colRMZ_DATDOK)).ToString 'izmjena to_string
         DTE(1) = "_"
         DTE(2) = Month(GVZag.GetFocusedRowCellValue(colRMZ_DATDOK)).ToString 'izmjena to_string
         DTE(3) = "_"

@@ -40,7 +40,7 @@ Public Class NarudzbeKupacaImportExcel
         oPartner = New classPartneri(SifraPartnera)
         Dim SB As New Text.StringBuilder
         Dim SifraArtikla As String = ""
-        Dim xDateFilte As String = "#" & Year(DatumDokumenta) & "/" & Month(DatumDokumenta) & "/" & Day(DatumDokumenta) & "#"
+        Dim xDateFilte As String = "#" & Year(DatumDokumenta) & "/" & Month(DatumDokumenta) & "/" & DateAndTime.Day(DatumDokumenta) & "#"
         Try
             ClientSimple(0, xDT.Rows.Count, "INIT", "")
 

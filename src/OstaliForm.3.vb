@@ -441,7 +441,7 @@ Partial Public Class OstaliForm
     Private Sub PopulateGridZagPrekoKlaseAsync()
 
         Dim xGodinaInt, xDatumInt As Int16
-        Dim xStatusDataAccess As OstaliForm.StatusDataAccessEnum
+        Dim xStatusDataAccess As StatusDataAccessEnum
 
         SetHourGlass(True)
 

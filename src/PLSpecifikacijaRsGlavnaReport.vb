@@ -103,7 +103,7 @@ Partial Public Class PLSpecifikacijaRSGlavnaReport
         txtPeriodDO.Text = Kockice(danStr & mjStr & GODINA.ToString)
         txtIsplataDO.Text = txtPeriodDO.Text
         ' The filing date is today's date, padded as dd MM yyyy.
-        danStr = Day(Now)
+        danStr = DateAndTime.Day(Now)
         If danStr.Length = 1 Then danStr = "0" & danStr
         mjStr = Month(Now)
         If mjStr.Length = 1 Then mjStr = "0" & mjStr

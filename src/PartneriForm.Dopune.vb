@@ -45,4 +45,60 @@ Partial Public Class PartneriForm
         End Set
     End Property
 
+    ''' <summary>Binds the grid to a view of the partner cache with the current filter (myFilter).</summary>
+    Private Sub PopulateGrid()
+        dvMain = New DataView(classPartneri.cachePartneri, myFilter, "P_SIFRA", DataViewRowState.CurrentRows)
+        GCC.DataSource = dvMain
+        lblCount.Text = dvMain.Count
+        ButtonsEnabled()
+    End Sub
+
+    ''' <summary>Edit, delete and print need a row in the grid.</summary>
+    Private Sub ButtonsEnabled()
+        If GView.RowCount = 0 Then
+            btnIzmjeni.Enabled = False
+            btnBrisi.Enabled = False
+            btnPrintaj.Enabled = False
+        Else
+            btnIzmjeni.Enabled = True
+            btnBrisi.Enabled = True
+            btnPrintaj.Enabled = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' True shows the editor panel over the grid (Printaj saves, Izlaz cancels); False shows the
+    ''' grid again.
+    ''' </summary>
+    Private Sub LockBasicWindow(ByVal ulaz As Boolean)
+        If ulaz Then
+            isLockedWindow = True
+            pnl.Location = GCC.Location
+            GCC.Visible = False
+            pnl.Visible = True
+            btnNovi.Visible = False
+            btnIzmjeni.Visible = False
+            btnBrisi.Visible = False
+            btnPrintaj.Enabled = True
+            btnPrintaj.Text = LR(162, 0)
+            btnIzlaz.Text = LR(15, 0)
+            txtSifra.Focus()
+        Else
+            isLockedWindow = False
+            GCC.Visible = True
+            pnl.Visible = False
+            btnNovi.Visible = True
+            btnIzmjeni.Visible = True
+            btnBrisi.Visible = True
+            btnPrintaj.Text = LR(160, 0)
+            btnIzlaz.Text = LR(56, 1)
+            GCC.Focus()
+        End If
+    End Sub
+
+    ''' <summary>The number rounded to the given decimals (map coordinates).</summary>
+    Private Function DoubleFormat(ByVal broj As Double, ByVal decimala As Integer) As Double
+        Return Math.Round(broj, decimala)
+    End Function
+
 End Class

@@ -65,7 +65,7 @@ Public Class RMNivelacijaReport
             Me.lblStanje.Text = LR(921, -1)
         Else
             ' Parts are not zero-padded, so month 3 and day 5 end in "-3-5".
-            Me.txtDok.Text = "N" & "-" & Year(DatDok) & "-" & Month(DatDok) & "-" & Day(DatDok)
+            Me.txtDok.Text = "N" & "-" & Year(DatDok) & "-" & Month(DatDok) & "-" & DateAndTime.Day(DatDok)
             Me.lblStanje.Text = LR(929, -1)
         End If
         Me.txtDatDok.Text = FormatDateTime(DatDok, DateFormat.ShortDate)

@@ -50,7 +50,7 @@ Public Class SpisakLogovanihForm
                 Dim dStartDatum As String
                 Dim dGodina As Integer = Year(Now)
                 Dim dMesec As Integer = Month(Now)
-                Dim dDan As Integer = Day(Now)
+                Dim dDan As Integer = DateAndTime.Day(Now)
                 ' Invariant culture gives the month/day/year # literal that RowFilter parses. The
                 ' cutoff is today's midnight, so a session that expired earlier today still shows.
                 dStartDatum = String.Format(Globalization.CultureInfo.InvariantCulture.DateTimeFormat, "(Expires >=#{0}#)", New Date(dGodina, dMesec, dDan, 0, 0, 0))

@@ -598,7 +598,7 @@ Public Class UpitnaDatumiForm
             Dim KoncovkaNaziva As String = ""
             Dim myGodina As String = CStr(Year(CDate(deDoDatum.EditValue)))
             Dim myMjesec As String = CStr(Month(CDate(deDoDatum.EditValue)))
-            Dim myDan As String = CStr(Day(CDate(deDoDatum.EditValue)))
+            Dim myDan As String = CStr(DateAndTime.Day(CDate(deDoDatum.EditValue)))
             If myMjesec.Length = 1 Then myMjesec = "0" & myMjesec
             If myDan.Length = 1 Then myDan = "0" & myDan
             ' Zero padding keeps the name a fixed length, so 5 March 2024 gives
@@ -654,7 +654,7 @@ Public Class UpitnaDatumiForm
 
         Dim myGodina As String = CStr(Year(CDate(deDoDatum.EditValue)))
         Dim myMjesec As String = CStr(Month(CDate(deDoDatum.EditValue)))
-        Dim myDan As String = CStr(Day(CDate(deDoDatum.EditValue)))
+        Dim myDan As String = CStr(DateAndTime.Day(CDate(deDoDatum.EditValue)))
         If myMjesec.Length = 1 Then myMjesec = "0" & myMjesec
         If myDan.Length = 1 Then myDan = "0" & myDan
         ' This name must stay identical to KoncovkaNaziva in the export routine, which zips the

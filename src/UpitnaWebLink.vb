@@ -423,7 +423,7 @@ Public Class UpitnaWebLink
         Dim FileNew As String = ""
         ' The name is the company name without spaces, then the end date as ddMMyyyy, then
         ' "_Entries"; day 5 of month 3 gives "0503" followed by the year.
-        FileNew = GetFirma.FirmaIme.Trim.Replace(" ", "") & NaDva(Day(deDoDatum.EditValue)) & NaDva(Month(deDoDatum.EditValue)) & Year(deDoDatum.EditValue) & "_Entries"
+        FileNew = GetFirma.FirmaIme.Trim.Replace(" ", "") & NaDva(DateAndTime.Day(deDoDatum.EditValue)) & NaDva(Month(deDoDatum.EditValue)) & Year(deDoDatum.EditValue) & "_Entries"
 
         Export_DT_Excel_New(dt, FileNew, True)
     End Sub

@@ -453,7 +453,7 @@ Partial Public Class VirmaniForm
             If tekst2 = "" Then
                 tekst2 = "        "
             Else
-                dan = Day(CDate(r.Item("VI_DATUM"))).ToString.PadLeft(2, "0"c)
+                dan = DateAndTime.Day(CDate(r.Item("VI_DATUM"))).ToString.PadLeft(2, "0"c)
                 mjesec = Month(CDate(r.Item("VI_DATUM"))).ToString.PadLeft(2, "0"c)
                 godina = Year(CDate(r.Item("VI_DATUM"))).ToString.Substring(2, 2)
                 ' The date prints as two-digit day, two spaces, two-digit month, one space and a
@@ -467,7 +467,7 @@ Partial Public Class VirmaniForm
             ' An empty date here stays empty, and PadLeft(41) then fills the whole field with
             ' spaces.
             If tekst2 <> "" Then
-                dan = Day(CDate(r.Item("VI_OD"))).ToString.PadLeft(2, "0"c)
+                dan = DateAndTime.Day(CDate(r.Item("VI_OD"))).ToString.PadLeft(2, "0"c)
                 mjesec = Month(CDate(r.Item("VI_OD"))).ToString.PadLeft(2, "0"c)
                 godina = Year(CDate(r.Item("VI_OD"))).ToString.Substring(2, 2)
                 tekst2 = dan & "  " & mjesec & " " & godina
@@ -482,7 +482,7 @@ Partial Public Class VirmaniForm
 
             tekst2 = NullToPrazno(r.Item("VI_DO"))
             If tekst2 <> "" Then
-                dan = Day(CDate(r.Item("VI_DO"))).ToString.PadLeft(2, "0"c)
+                dan = DateAndTime.Day(CDate(r.Item("VI_DO"))).ToString.PadLeft(2, "0"c)
                 mjesec = Month(CDate(r.Item("VI_DO"))).ToString.PadLeft(2, "0"c)
                 godina = Year(CDate(r.Item("VI_DO"))).ToString.Substring(2, 2)
                 tekst2 = dan & "  " & mjesec & " " & godina

@@ -80,7 +80,7 @@ Public Class ZatvaranjeReport
 
             Dim yr As Integer = Year(odDatum)
             Dim mn As Integer = Month(odDatum)
-            Dim dy As Integer = Day(odDatum)
+            Dim dy As Integer = DateAndTime.Day(odDatum)
             ' 1 filters on DPO; any other positive value filters on DATUM; 0 or less applies no
             ' filter.
             If DodatniFilter = 1 Then
@@ -90,14 +90,14 @@ Public Class ZatvaranjeReport
                 filter = filter & (String.Format(System.Globalization.CultureInfo.InvariantCulture.DateTimeFormat, " (DPO >=#{0}#)", New DateTime(yr, mn, dy, 0, 0, 0)))
                 yr = Year(DoDatum)
                 mn = Month(DoDatum)
-                dy = Day(DoDatum)
+                dy = DateAndTime.Day(DoDatum)
                 filter = filter & (String.Format(System.Globalization.CultureInfo.InvariantCulture.DateTimeFormat, " AND (DPO <=#{0}#)", New DateTime(yr, mn, dy, 23, 59, 59)))
                 If jeLiRocnost Then filter = filter & " AND (X = 0)"
             Else
                 filter = filter & (String.Format(System.Globalization.CultureInfo.InvariantCulture.DateTimeFormat, " (DATUM >=#{0}#)", New DateTime(yr, mn, dy, 0, 0, 0)))
                 yr = Year(DoDatum)
                 mn = Month(DoDatum)
-                dy = Day(DoDatum)
+                dy = DateAndTime.Day(DoDatum)
                 filter = filter & (String.Format(System.Globalization.CultureInfo.InvariantCulture.DateTimeFormat, " AND (DATUM <=#{0}#)", New DateTime(yr, mn, dy, 23, 59, 59)))
             End If
             dataView.RowFilter = filter

@@ -460,7 +460,7 @@ Partial Public Class classPOSKasa
                 Dim dt1 As DateTime = Now
                 Dim y As Integer = Year(dt1)
                 Dim m As Integer = Month(dt1)
-                Dim d As Integer = Day(dt1)
+                Dim d As Integer = DateAndTime.Day(dt1)
                 Dim h As Integer = Hour(dt1)
                 Dim min As Integer = Minute(dt1)
                 Dim s As Integer = Second(dt1)

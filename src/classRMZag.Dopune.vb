@@ -111,6 +111,18 @@ Partial Public Class classRMZag
 
 #End Region
 
+    ''' <summary>
+    ''' Hands a result to the callback the constructor bound for the calling form, on that form's
+    ''' thread; a closed form or an unknown form name is ignored.
+    ''' </summary>
+    Private Sub CallClient(ByVal returnDT As DataTable, ByVal msg As String)
+        Try
+            _ClientForm.Invoke(_callClientFinal, returnDT, msg)
+        Catch ex As Exception
+        End Try
+        Threading.Thread.Sleep(1)
+    End Sub
+
 #Region "Godine"
 
     ''' <summary>

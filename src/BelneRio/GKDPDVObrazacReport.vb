@@ -118,7 +118,7 @@ Partial Public Class GKDPDVObrazacReport
 
         ' Day returns 1 to 31, so after padding the string always has two characters. For example,
         ' 5 becomes "05", which fills the boxes with "0" and "5".
-        Dim pomString As String = Day(OdDat)
+        Dim pomString As String = DateAndTime.Day(OdDat)
         If pomString.Length = 1 Then
             pomString = "0" & pomString
         End If
@@ -145,7 +145,7 @@ Partial Public Class GKDPDVObrazacReport
         lblGodinaOd4.Text = pomString2.Substring(3, 1)
 
         ' The end date is split by the same rules as the start date.
-        pomString = Day(DoDat)
+        pomString = DateAndTime.Day(DoDat)
         If pomString.Length = 1 Then
             pomString = "0" & pomString
         End If

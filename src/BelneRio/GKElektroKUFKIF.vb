@@ -284,7 +284,7 @@ Public Class GKElektroKUFKIF
         pString &= tip.ToString & ";"
         ' A one-character RBR is padded, so "1" gives "01". Longer text is left as it is.
         pString &= txtRBR.Text.PadLeft(2, "0"c) & ";"
-        pString &= Year(_datum).ToString & "-" & Month(_datum).ToString.PadLeft(2, "0"c) & "-" & Day(_datum).ToString.PadLeft(2, "0"c) & ";"
+        pString &= Year(_datum).ToString & "-" & Month(_datum).ToString.PadLeft(2, "0"c) & "-" & DateAndTime.Day(_datum).ToString.PadLeft(2, "0"c) & ";"
         pString &= Hour(_datumIspisa).ToString.PadLeft(2, "0"c) & ":" & Minute(_datumIspisa).ToString.PadLeft(2, "0"c) & ":" & Second(_datumIspisa).ToString.PadLeft(2, "0"c)
         pString &= vbCrLf
 
@@ -905,7 +905,7 @@ Public Class GKElektroKUFKIF
         Else
             Dim mm As String = Month(Ulaz).ToString.PadLeft(2, "0"c)
             Dim yy As String = Year(Ulaz).ToString
-            Dim dd As String = Day(Ulaz).ToString.PadLeft(2, "0"c)
+            Dim dd As String = DateAndTime.Day(Ulaz).ToString.PadLeft(2, "0"c)
             DatumEKK = yy & "-" & mm & "-" & dd
         End If
 

@@ -580,7 +580,7 @@ Public Class ImportExportExcelForm
             tek.Cells("C99").Value = GetFirma.Email
 
             ' Day and month are written without padding or year, so day 5 of month 3 gives "5.3.".
-            tek.Cells("C100").Value = Day(Now).ToString & "." & Month(Now).ToString & "."
+            tek.Cells("C100").Value = DateAndTime.Day(Now).ToString & "." & Month(Now).ToString & "."
 
         End If
     End Sub

@@ -552,7 +552,7 @@ Partial Public Class KalkulacijeForm
             End If
             ' Changing the invoice date moves the due date by the days field. For example, 30 days
             ' gives a due date 30 days after the invoice date.
-            Me.deDPO.EditValue = DateAdd(DateInterval.Day, Me.txtDpoDani.Text, Me.deDatumFaktura.EditValue)
+            Me.deDPO.EditValue = DateAdd(DateInterval.Day, CDbl(Me.txtDpoDani.Text), Me.deDatumFaktura.EditValue)
         ElseIf _me.Name = "deDPO" Then
             ' Changing the due date recalculates the days. A due date 45 days after the invoice
             ' gives 45, and an earlier due date gives a negative count.
@@ -569,7 +569,7 @@ Partial Public Class KalkulacijeForm
         End If
         ' The due date is recalculated only when an invoice date is set.
         If Me.deDatumFaktura.EditValue <> Nothing Then
-            Me.deDPO.EditValue = DateAdd(DateInterval.Day, Me.txtDpoDani.Text, Me.deDatumFaktura.EditValue)
+            Me.deDPO.EditValue = DateAdd(DateInterval.Day, CDbl(Me.txtDpoDani.Text), Me.deDatumFaktura.EditValue)
         End If
 
     End Sub

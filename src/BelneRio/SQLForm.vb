@@ -774,7 +774,7 @@ Public Class SQLForm
                 Ret = Ulaz
             Else
                 varD = CDate(Ulaz)
-                Ret = Year(varD).ToString + "-" + Month(varD).ToString.PadLeft(2, "0"c) + "-" + Day(varD).ToString.PadLeft(2, "0"c)
+                Ret = Year(varD).ToString + "-" + Month(varD).ToString.PadLeft(2, "0"c) + "-" + DateAndTime.Day(varD).ToString.PadLeft(2, "0"c)
             End If
         Else
             Ret = Ulaz

@@ -224,7 +224,7 @@ Partial Public Class VirmaniForm
                 ' Dates print as "dd  MM yy" with two spaces after the day. For example, 5 March
                 ' 2024 prints as "05  03 24". The year's last two digits are taken from the
                 ' four-digit year.
-                DanT = Day(myRow.Item("VI_DATUM")).ToString.PadLeft(2, "0")
+                DanT = DateAndTime.Day(myRow.Item("VI_DATUM")).ToString.PadLeft(2, "0")
                 MjesecT = Month(myRow.Item("VI_DATUM")).ToString.PadLeft(2, "0")
                 GodinaT = Year(myRow.Item("VI_DATUM")).ToString.Substring(2, 2)
 
@@ -235,7 +235,7 @@ Partial Public Class VirmaniForm
 
             SubStrData = NullToPrazno(myRow.Item("VI_OD"))
             If SubStrData <> "" Then
-                DanT = Day(myRow.Item("VI_OD")).ToString.PadLeft(2, "0")
+                DanT = DateAndTime.Day(myRow.Item("VI_OD")).ToString.PadLeft(2, "0")
                 MjesecT = Month(myRow.Item("VI_OD")).ToString.PadLeft(2, "0")
                 GodinaT = Year(myRow.Item("VI_OD")).ToString.Substring(2, 2)
 
@@ -251,7 +251,7 @@ Partial Public Class VirmaniForm
 
             SubStrData = NullToPrazno(myRow.Item("VI_DO"))
             If SubStrData <> "" Then
-                DanT = Day(myRow.Item("VI_DO")).ToString.PadLeft(2, "0")
+                DanT = DateAndTime.Day(myRow.Item("VI_DO")).ToString.PadLeft(2, "0")
                 MjesecT = Month(myRow.Item("VI_DO")).ToString.PadLeft(2, "0")
                 GodinaT = Year(myRow.Item("VI_DO")).ToString.Substring(2, 2)
 
