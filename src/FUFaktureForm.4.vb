@@ -499,4 +499,5 @@ Partial Public Class FUFaktureForm
         End If
 
     End Sub
+
 End Class

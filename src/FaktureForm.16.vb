@@ -663,7 +663,8 @@ Partial Public Class FaktureForm
     End Sub
 
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
-        Printaj()
+        ' No output letter: Printaj opens the print form for the focused document.
+        Printaj(False, False, "")
     End Sub
 
     Private Sub cm_KontrolaRaspolozivosti_Click(sender As Object, e As EventArgs) Handles cm_KontrolaRaspolozivosti.Click
@@ -970,5 +971,102 @@ Partial Public Class FaktureForm
             classDocumentManager.Open(docStr)
         End If
 
+    End Sub
+
+    Private Sub cm_Email_Click(sender As Object, e As EventArgs) Handles cm_Email.Click
+        If Not (GVZag.FocusedRowHandle = Int32.MinValue Or GVZag.FocusedRowHandle = -2147483646) Then
+            Dim mPartnerMail As String = ""
+
+            ' Without a partner e-mail address, a warning names the partner and no mail is
+            ' prepared.
+            mPartnerMail = NullToPrazno(classPartneri.cachePartneri.Rows.Find(GVZag.GetFocusedRowCellValue(colRMZ_PARTNER)).Item("P_EMAIL"))
+
+            ' Otvaranje email-a samo ako postoji email Adresa kod Partnera
+            If String.IsNullOrEmpty(mPartnerMail) Then
+                WarningMessage(String.Format("{0} {1} {2}", LR(1327, -1), LR(2034, -1).ToLower, GVZag.GetFocusedRowCellValue(colPARTNERNAZIV)))
+                Return
+            End If
+
+            ' Poziv forme
+            SlanjeEmaila_bez_i_sa_CC(mPartnerMail, "")
+
+        End If
+
+    End Sub
+
+    Private Sub cm_EmailSaListom_Click(sender As Object, e As EventArgs) Handles cm_EmailSaListom.Click
+        If Not (GVZag.FocusedRowHandle = Int32.MinValue Or GVZag.FocusedRowHandle = -2147483646) Then
+            Dim mPartnerMail As String = ""
+
+            ' Unlike the plain e-mail, an empty partner address is passed on to the copy form
+            ' here.
+            mPartnerMail = NullToPrazno(classPartneri.cachePartneri.Rows.Find(GVZag.GetFocusedRowCellValue(colRMZ_PARTNER)).Item("P_EMAIL"))
+
+            ' Poziv forme
+            Using f1 As New SlanjeEmailaCCForm
+                f1.PartnerToEmail = mPartnerMail
+                f1.SetEmailCallBack = AddressOf SlanjeEmailaCCCallback
+                f1.ShowDialog(Me)
+            End Using
+
+        End If
+    End Sub
+
+    Private Sub SlanjeEmailaCCCallback(OsnovniEMail As String, Emailovi As String)
+        SlanjeEmaila_bez_i_sa_CC(OsnovniEMail, Emailovi)
+    End Sub
+
+    Private Sub cm_KreirajStornoDok_Click(sender As Object, e As EventArgs) Handles cm_KreirajStornoDok.Click
+        KreirajKopijuDokumenta(True)
+    End Sub
+
+    Private Sub cm_newTemp_Click(sender As Object, e As EventArgs) Handles cm_NewTemp.Click
+        Dim frm As DocManUploadTempForm
+        Dim SourceView As DevExpress.XtraGrid.Views.Base.ColumnView = GCZag.FocusedView
+
+        Dim L_ID As Int32 = SourceView.GetRowCellValue(SourceView.FocusedRowHandle, colRMZ_ID)
+        Dim l_DOC_NoviOpis As String = "D: " & SourceView.GetRowCellValue(SourceView.FocusedRowHandle, colRMZ_DOK) &
+                                        " " & SourceView.GetRowCellValue(SourceView.FocusedRowHandle, colRMZ_DATDOK) &
+                                        " (" & SourceView.GetRowCellValue(SourceView.FocusedRowHandle, colRMZ_PARTNER) & ")"
+        Dim L_Prefix As String = String.Empty
+        If L_ID <> 0 Then
+            modPomocneFunkcije.SetHourGlass(True)
+            ' The row id travels to the upload form and comes back as a string to
+            ' UploadIztempCallback.
+            frm = New DocManUploadTempForm() With {.NoviOpis = l_DOC_NoviOpis, .Vrsta = 2, .DocID = L_ID}
+            frm.SetDocCallback = New SetPartnerDelegat(AddressOf UploadIztempCallback)
+            frm.ShowDialog()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' zaID must convert to an integer, or CInt throws. The row is looked up in GVZag itself rather
+    ''' than the focused view, starting at row 0.
+    ''' </summary>
+    Friend Sub UploadIztempCallback(ByVal zaID As String, ByVal NoviDoc As String)
+        Dim SourceView1 As DevExpress.XtraGrid.Views.Base.ColumnView = GVZag
+
+        Dim RedniBroj As Int32 = SourceView1.LocateByValue(0, colRMZ_ID, CInt(zaID))
+        Dim imeDoc As String = System.IO.Path.GetExtension(NoviDoc)
+        ' A negative result means the row is not currently in the view, for example after a filter
+        ' or reload. In that case the flag and link are not updated here.
+        If RedniBroj >= 0 Then
+            Select Case imeDoc
+                Case ".doc", ".docx"
+                    SourceView1.SetRowCellValue(RedniBroj, col_DOCFLAG, 6)
+                Case ".xls", ".xlsx"
+                    SourceView1.SetRowCellValue(RedniBroj, col_DOCFLAG, 2)
+                Case ".pdf"
+                    SourceView1.SetRowCellValue(RedniBroj, col_DOCFLAG, 4)
+                Case ".jpg", ".png"
+                    SourceView1.SetRowCellValue(RedniBroj, col_DOCFLAG, 3)
+                Case ".zip", ".rar"
+                    SourceView1.SetRowCellValue(RedniBroj, col_DOCFLAG, 7)
+                Case Else
+                    SourceView1.SetRowCellValue(RedniBroj, col_DOCFLAG, 5)
+
+            End Select
+            SourceView1.SetRowCellValue(RedniBroj, colRMZ_DDC, NoviDoc)
+        End If
     End Sub
 End Class
