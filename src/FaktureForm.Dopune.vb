@@ -43,4 +43,49 @@ Partial Public Class FaktureForm
         If fToDo IsNot Nothing Then fToDo.PopulateList()
     End Sub
 
+    ''' <summary>
+    ''' Fills the year box: "Dnevnik" (the journal) first and selected; online, the years that
+    ''' hold invoices of this kind are merged in later from a background thread (DisplayDataGodine).
+    ''' </summary>
+    Private Sub PopulateCboGodina()
+        If xDTGodine Is Nothing Then xDTGodine = New DataTable("Godine")
+        xDTGodine.Columns.Clear()
+        xDTGodine.Rows.Clear()
+
+        xDTGodine.Columns.Add("DD", GetType(String))
+        xDTGodine.Columns.Add("Naziv", GetType(String))
+
+        Dim dr_godine As DataRow = xDTGodine.NewRow
+        dr_godine("DD") = "Dnevnik"
+        dr_godine("Naziv") = LR(2098)
+        xDTGodine.Rows.Add(dr_godine)
+
+        If gOnlineOffLine = 1 Then
+            Dim cg As New classRMZag
+            cg.ClientForm = Me
+            cg.P09_RMZ_VD = vrstaDokumenta
+            cg.CallClientCallback = AddressOf DisplayDataGodine
+            GodineThread = New System.Threading.Thread(AddressOf cg.PopulateCBOGodina)
+            GodineThread.Name = "Godine"
+            GodineThread.IsBackground = True
+            GodineThread.Start()
+        End If
+
+        cboGodina.Properties.DataSource = xDTGodine
+        cboGodina.Properties.ValueMember = "DD"
+        cboGodina.Properties.DisplayMember = "Naziv"
+
+        ' The display column is added only once, however many times the list is refilled.
+        If Not bDodaoGodineKol Then
+            cboGodina.Properties.Columns.Add(New DevExpress.XtraEditors.Controls.LookUpColumnInfo("Naziv", "Naziv", 70))
+            bDodaoGodineKol = True
+        End If
+
+        cboGodina.EditValue = "Dnevnik"
+    End Sub
+
+    Friend Sub DisplayDataGodine(myDT As DataTable)
+        xDTGodine.Merge(myDT)
+    End Sub
+
 End Class

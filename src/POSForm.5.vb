@@ -62,7 +62,7 @@ Partial Public Class POSForm
             ' The total must be read after the grid is bound, because it comes from the column
             ' summary. It is shown with 2 decimals.
             Dim dNewTotal As Decimal = CDec(colRMS_IZLAZMPV.SummaryItem.SummaryValue.ToString)
-            PostaviIznos(dNewTotal.FMDec(2))
+            PostaviIznos(FMDec(dNewTotal, 2))
 
             UnosDokPanel.Focus()
             txtSifra.Focus()
@@ -288,7 +288,7 @@ Partial Public Class POSForm
                 ' The total is read from the grid summary. It runs even when the pro-forma
                 ' returned no lines.
                 Dim dNewTotal As Decimal = CDec(colRMS_IZLAZMPV.SummaryItem.SummaryValue.ToString)
-                PostaviIznos(dNewTotal.FMDec(2))
+                PostaviIznos(FMDec(dNewTotal, 2))
 
                 UnosDokPanel.Focus()
                 txtSifra.Focus()
@@ -517,7 +517,7 @@ Partial Public Class POSForm
                 End Try
                 ' Release is outside the Try, so it runs after a failed read as well.
                 tagPOSVaga.posCommon.Release()
-                ceKolicina.EditValue = POSVagaOPOSPesho.FMDec(3)
+                ceKolicina.EditValue = FMDec(POSVagaOPOSPesho, 3)
                 ' When the code field was the last control, the line is added straight away.
                 ' Otherwise focus moves on with Tab.
                 If ZadnjiCtl.Name = "txtSifra" Then

@@ -252,7 +252,7 @@ Partial Public Class RMArtikalInfoForm
     ''' Refreshes the grid. When PozivPoPLU is True, only the item list passed from a document is
     ''' queried, and the filter fields and dates are ignored.
     ''' </summary>
-    Private Sub Osvjezi(PozivPoPLU As Boolean)
+    Private Sub Osvjezi(Optional PozivPoPLU As Boolean = False)
         SetHourGlass(True)
 
         Dim m_Grupa As String

@@ -15,7 +15,7 @@ Public Class RMRadniNalogReport
             ZaPartnera As String,
             isKalkulacija As Short,
             mySort As String,
-            isBezProfit As Boolean)
+            Optional isBezProfit As Boolean = False)
         ' This call is required by the designer.
         InitializeComponent()
 

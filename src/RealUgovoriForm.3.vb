@@ -9,7 +9,7 @@ Imports DevExpress.XtraPrinting
 Partial Public Class RealUgovoriForm
   Inherits DevExpress.XtraEditors.XtraForm
 
-  Private myPosiljalac As String = ""
+  Friend myPosiljalac As String = ""
   Dim putDoXML As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Line_" & Name & "_GV.xml"
   Private MyID As Integer = 0
   Private MyPosID As Integer = 0

@@ -13,7 +13,7 @@ Imports DevExpress.XtraGrid.Views.Grid.ViewInfo
 Partial Public Class UgovoriTenderiForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Dim myTip As Integer = 0
+    Friend myTip As Integer = 0
 
     Dim isLoading As Boolean = True
 

@@ -9,7 +9,7 @@ Partial Public Class classCjenovnik
     ''' prices and can reject articles inactive there when SamoAktivneSifre is set. Each "not
     ''' usable" outcome returns early with empty name fields and GrupaID -1.
     ''' </summary>
-    Friend Shared Function GetArtikalNameEx(Ulaz As String, iKonto As Integer, SamoAktivneSifre As Boolean) As ArtikalStruktura
+    Friend Shared Function GetArtikalNameEx(Ulaz As String, iKonto As Integer, Optional SamoAktivneSifre As Boolean = False) As ArtikalStruktura
 
         Dim nRECORDS As Boolean = True
         Dim iTipBarKoda As Short = 0

@@ -13,7 +13,7 @@ Public Class classKursnaLista
     ''' KursNaDan is set only when a rate is found. Example: with rates dated the 1st and the 10th,
     ''' NaDan = the 5th returns the rate of the 1st.
     ''' </summary>
-    Friend Shared Function GetKursNaDatumLINQ(ByVal Valuta As String, ByVal NaDan As Date, ByRef KursNaDan As Date) As Decimal
+    Friend Shared Function GetKursNaDatumLINQ(ByVal Valuta As String, ByVal NaDan As Date, Optional ByRef KursNaDan As Date = Nothing) As Decimal
         Dim Kurs As Decimal = 0
 
         Dim query_kr = From kr In cacheKursnaLista.AsEnumerable

@@ -173,7 +173,7 @@ Public Class classObrJed
         End Try
 
     End Sub
-    Friend Shared Function PopulateLookupObrJed(ByVal bSaSve As Boolean) As DataTable
+    Friend Shared Function PopulateLookupObrJed(Optional ByVal bSaSve As Boolean = False) As DataTable
 
         Dim dt As New DataTable
 

@@ -446,4 +446,41 @@ Partial Public Class classRMZag
 
 #End Region
 
+#Region "Dodatni brojevi"
+
+    ''' <summary>The number the next document of kind VD gets in that year, for kinds kept outside warehouses ("000001" when offline or on error).</summary>
+    Friend Function DajMiNoviBrojDokumentaBezSkladista(ByVal Godina As Short, ByVal VD As Short) As String
+        Dim rez1 As String = "000001"
+        If gOnlineOffLine = 1 Then
+            Dim wSVC As CloudRM.CloudRMClient = KlijentRM()
+            Try
+                rez1 = wSVC.DajMiNoviBrojDokumentaNarudzbaDob(gFirmaGUID, Godina, VD)
+                wSVC.Close()
+            Catch ex As Exception
+                wSVC.Abort()
+                Call GlobalServiceMessage(Me.GetType().Name + "-" + System.Reflection.MethodInfo.GetCurrentMethod().Name, ex.ToString)
+            End Try
+        End If
+        Return rez1
+    End Function
+
+    ''' <summary>True when another work order of the warehouse and year (not ZagID) already has this number.</summary>
+    Friend Function DaLiRadniNalogSaOvimBrojemVecPostoji(ByVal Skladiste As Short, ByVal ZagID As Integer, ByVal OtacID As Integer, ByVal BrojDokumenta As String, ByVal Godina As Short) As Boolean
+        Dim cnt As Short = 0
+        Dim wSVC As New CloudRM5.CloudRM5Client
+        wSVC.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        wSVC.ClientCredentials.UserName.Password = gAutoLoginPassword
+        wSVC.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudRM5"))
+        Try
+            cnt = wSVC.DaLiRadniNalogSaOvimBrojemVecPostoji(gFirmaGUID, Skladiste, ZagID, OtacID, BrojDokumenta, Godina)
+            wSVC.Close()
+        Catch ex As Exception
+            wSVC.Abort()
+            Call GlobalServiceMessage(Me.GetType().Name + "-" + System.Reflection.MethodInfo.GetCurrentMethod().Name, ex.ToString)
+        End Try
+        Return cnt > 0
+    End Function
+
+#End Region
+
 End Class

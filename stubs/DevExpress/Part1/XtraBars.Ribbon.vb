@@ -157,6 +157,8 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property ShowQatLocationSelector As Boolean
         Public Property AllowKeyTips As Boolean
         Public Property AllowMinimizeRibbon As Boolean
+        ' Whether the ribbon is collapsed to its page headers; the stand-in draws one menu line either way.
+        Public Property Minimized As Boolean
         Public Property ApplicationButtonDropDownControl As PopupMenu
         Public Property ApplicationButtonText As String
         Public Property ApplicationCaption As String

@@ -271,7 +271,7 @@ Namespace DevExpress.XtraBars
             LinksPersistInfo = New LinksInfo(ItemLinks)
         End Sub
 
-        Friend ReadOnly ItemLinks As BarItemLinkCollection
+        Public ReadOnly Property ItemLinks As BarItemLinkCollection
         Public ReadOnly Property LinksPersistInfo As LinksInfo
 
         Friend Overrides Function CreateStripItem(link As BarItemLink) As ToolStripItem
