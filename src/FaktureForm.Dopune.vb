@@ -88,4 +88,150 @@ Partial Public Class FaktureForm
         xDTGodine.Merge(myDT)
     End Sub
 
+    ''' <summary>
+    ''' The year box as the header queries take it: "Dnevnik" gives kind 0; "X-Y" kind 1 with
+    ''' GOD = X and GOD1 = Y; a plain year N kind 2 with GOD1 = N.
+    ''' </summary>
+    Private Sub GodineIzBoxa(ByRef TipGodine As Int16, ByRef GOD As Int16, ByRef GOD1 As Int16)
+        If cboGodina.EditValue = "Dnevnik" Then
+            TipGodine = 0
+            GOD = 0
+            GOD1 = 0
+        ElseIf Not IsNumeric(cboGodina.EditValue) Then
+            TipGodine = 1
+            Dim godina() As String = cboGodina.EditValue.ToString.Split("-")
+            GOD = godina(0).ToString
+            GOD1 = godina(1).ToString
+        Else
+            TipGodine = 2
+            GOD = 0
+            GOD1 = cboGodina.EditValue
+        End If
+    End Sub
+
+    ''' <summary>Loads the invoice headers of the chosen period at once and focuses the first.</summary>
+    Private Sub PopulateGridZaglavlja()
+        SetHourGlass(True)
+        Dim TipGodine, GOD, GOD1 As Int16
+        GodineIzBoxa(TipGodine, GOD, GOD1)
+
+        dtZag = classRMZag.PopulateGridZagFakt(_Konto, CShort(vrstaDokumenta), TipGodine, GOD1, GOD)
+
+        GCZag.DataSource = dtZag
+        GVZag.ClearSelection()
+        If dtZag.Rows.Count > 0 Then
+            GVZag.FocusedRowHandle = 0
+            GVZag.SelectRow(0)
+        End If
+
+        Call ButtonsEnabled("PopulateGridZaglavlja")
+        SetHourGlass(False)
+    End Sub
+
+    ''' <summary>As PopulateGridZaglavlja, on a background thread (classRMAsync, kind 0); the headers come back through PopulateGridZagPrekoKlaseCallBack.</summary>
+    Private Sub PopulateGridZagPrekoKlase()
+        SetHourGlass(True)
+        isLoading = True
+        Dim TipGodine, GOD, GOD1 As Int16
+        GodineIzBoxa(TipGodine, GOD, GOD1)
+
+        clAsync = New classRMAsync(Me, Me.Name, "Zag")
+        populateThread = New Threading.Thread(Sub() clAsync.PopulateGridZaglavlja(0, CStr(_Konto), CShort(vrstaDokumenta), TipGodine, GOD1, GOD))
+        populateThread.IsBackground = True
+        populateThread.Name = "PopulateGridZag"
+        populateThread.Start()
+    End Sub
+
+    ''' <summary>
+    ''' The headers from classRMAsync, or the answer classRMZag gives after a save or delete: a
+    ''' message is shown; a table is bound and its first header focused.
+    ''' </summary>
+    Friend Sub PopulateGridZagPrekoKlaseCallBack(myDT As DataTable, msg As String)
+        isLoading = False
+        If Not String.IsNullOrEmpty(msg) Then WarningMessage(msg)
+        If myDT IsNot Nothing Then
+            dtZag = myDT
+            GCZag.DataSource = dtZag
+            GVZag.ClearSelection()
+            If dtZag.Rows.Count > 0 Then
+                GVZag.FocusedRowHandle = 0
+                GVZag.SelectRow(0)
+            End If
+        End If
+        Call ButtonsEnabled("PopulateGridZagPrekoKlaseCallBack")
+        SetHourGlass(False)
+    End Sub
+
+    ''' <summary>
+    ''' Header buttons need a header, line buttons a line; in the archive (a year chosen instead
+    ''' of the journal) nothing is added or changed.
+    ''' </summary>
+    Private Sub ButtonsEnabled(ByVal myPozivalac As String)
+        Dim imaZag As Boolean = GVZag.RowCount > 0
+        Dim imaSta As Boolean = GVSta.RowCount > 0
+        If myPRIKAZ = 0 Then
+            btnNovoZaglavlje.Enabled = True
+            btnIzmjeniZaglavlje.Enabled = imaZag
+            btnNovaStavka.Enabled = imaZag
+            btnIzmjeniStavku.Enabled = imaSta
+            btnKnjizi.Enabled = imaSta
+        Else
+            btnNovoZaglavlje.Enabled = False
+            btnIzmjeniZaglavlje.Enabled = False
+            btnNovaStavka.Enabled = False
+            btnIzmjeniStavku.Enabled = False
+            btnKnjizi.Enabled = False
+        End If
+        btnPrint.Enabled = imaSta
+    End Sub
+
+    ''' <summary>
+    ''' A document another screen created: focused if the grid already lists it, otherwise read
+    ''' (with partner, warehouse and unit names) and added to the grid. Pro-formas are not added.
+    ''' </summary>
+    Private Sub PopulateCallBack(ByVal lokalniid As Integer)
+        If vrstaDokumenta = VrsteDokumenata.VeleprodajniPredracuni Or
+            vrstaDokumenta = VrsteDokumenata.ProizvodniPredracuni Or
+            vrstaDokumenta = VrsteDokumenata.MaloprodajniPredracuni Then
+            Exit Sub
+        End If
+        myFazRowIndex = GVZag.LocateByValue(0, colRMZ_ID, lokalniid)
+        If myFazRowIndex <> Integer.MinValue Then
+            GVZag.FocusedRowHandle = myFazRowIndex
+            Exit Sub
+        End If
+        clZag = New classRMZag(lokalniid)
+
+        cPartner = New classPartneri(clZag.P13_RMZ_PARTNER)
+        clZag.F13_PARTNERNAZIV = cPartner.Naziv
+        cPartner.Dispose()
+
+        cKonto = New classKonta(CStr(clZag.P02_RMZ_SKLADISTE))
+        clZag.F02_SKL_NAZIV = cKonto.NazivKonta
+        cKonto.Dispose()
+
+        Dim dr As DataRow
+        dr = classObrJed.GetObrJed(clZag.P08_RMZ_OBRJED)
+        clZag.F08_OBRJEDNAZIV = dr("OJ_NAZIV")
+
+        dtZag.Rows.Add(clZag.DodajDataRow(clZag, dtZag.NewRow))
+        GCZag.RefreshDataSource()
+
+        myFazRowIndex = GVZag.LocateByValue(0, colRMZ_ID, lokalniid)
+        GVZag.FocusedRowHandle = myFazRowIndex
+        GVZag.SelectRow(myFazRowIndex)
+
+        clZag.Dispose()
+    End Sub
+
+    Private Sub PopulateCallbackPuni(ByVal dummy As Integer)
+        ' isLoading keeps the change handlers quiet while the headers reload.
+        isLoading = True
+        PopulateGridZaglavlja()
+    End Sub
+
+    Private Sub ArtikalPuniCallBack(ByVal Sifra As String, ByVal KatBr As String, ByVal Naziv As String, JM As String, Vrsta As Short, NazivZaLablu As String, LokacijaOpis As String)
+        txtSifra.Text = Sifra
+    End Sub
+
 End Class

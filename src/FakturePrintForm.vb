@@ -1041,7 +1041,7 @@ Public Class FakturePrintForm
             ' Any exception from printing or parsing becomes strErr here, so Fiskalizacija shows
             ' it instead of "OK".
             strErr = "Greška printanja fiskalnog računa. Provjerite konekciju sa uređajem. " & ex.Message
-            ErrorLog2("RSAPI", "PrintRacunaSaPoziva", ex.ToString)
+            ErrorLog("RSAPI", "PrintRacunaSaPoziva", ex.ToString)
         End Try
     End Sub
 

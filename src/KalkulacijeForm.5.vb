@@ -178,7 +178,7 @@ Partial Public Class KalkulacijeForm
                     L_Opis = LR(1211) & ": " & SourceView.GetRowCellValue(SourceView.FocusedRowHandle, colRMZ_DOK) & " (" & SourceView.GetRowCellValue(SourceView.FocusedRowHandle, colRMZ_DATDOK) & ")"
 
             End Select
-            Dim DocString As String = classDocumentManager.Browse(DocumentType.Kalkulacije, L_ID, L_Opis)
+            Dim DocString As String = classDocumentManager.Browse(DOCPARENT.RobnoMaterijalno, L_ID, L_Opis)
 
             If Not String.IsNullOrWhiteSpace(DocString) Then
                 ' A result starting with "ERROR:" leaves the row unchanged.

@@ -332,7 +332,7 @@ Partial Public Class KalkulacijeForm
         ' The next document number depends on the warehouse, the user's working year and the
         ' document kind.
         txtBroj.Text = clZag.DajMiNoviBrojDokumenta(_Konto, gUserGodina, vrstaDokumenta)
-        deDatum.EditValue = FMDT(Now, ShortDate)
+        deDatum.EditValue = FMDT(Now, DateFormat.ShortDate)
 
         myFazRowIndex = 0
         GVZag.ClearColumnsFilter()

@@ -1,0 +1,22 @@
+' Members of CjenDobavBeldeliaForm that its other pieces use but none declares.
+Imports System.IO
+
+Partial Public Class CjenDobavBeldeliaForm
+
+    ''' <summary>
+    ''' Restores the grid layout saved in putDoXML and the window's size, place and start position
+    ''' (keys "UserID|FormName|Setting"); a missing setting leaves the designer values.
+    ''' </summary>
+    Private Sub LoadUserSettings()
+        If Not File.Exists(putDoXML) Then Exit Sub
+        GControl.ForceInitialize()
+        gvCjeneDobavljaca.RestoreLayoutFromXml(putDoXML)
+        Try
+            Me.StartPosition = GetUser.UserSettings(GetUser.UserID & "|" & Me.Name.ToString & "|StartUp").Value1
+            Me.ClientSize = New Size(GetUser.UserSettings(GetUser.UserID & "|" & Me.Name.ToString & "|Size").Value1, GetUser.UserSettings(GetUser.UserID & "|" & Me.Name.ToString & "|Size").Value2)
+            Me.Location = New Point(GetUser.UserSettings(GetUser.UserID & "|" & Me.Name.ToString & "|Location").Value1, GetUser.UserSettings(GetUser.UserID & "|" & Me.Name.ToString & "|Location").Value2)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+End Class
