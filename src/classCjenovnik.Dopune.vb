@@ -53,4 +53,64 @@ Partial Public Class classCjenovnik
         Return red
     End Function
 
+    Private Shared Function KlijentArtikli() As CloudArtikli.CloudArtikliClient
+        Dim wSVC As New CloudArtikli.CloudArtikliClient
+        wSVC.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        wSVC.ClientCredentials.UserName.Password = gAutoLoginPassword
+        wSVC.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudArtikli"))
+        Return wSVC
+    End Function
+
+    ''' <summary>
+    ''' Makes the article active or inactive in the price list of the warehouse (0: every
+    ''' warehouse); a refusal from the service is shown.
+    ''' </summary>
+    Friend Sub OsvjeziStatusAktivno(ByVal isAktivno As Boolean, ByVal Skladiste As Short, ByVal Artikal As String)
+        Dim odgovor As String = ""
+        Dim wSVC As CloudArtikli.CloudArtikliClient = KlijentArtikli()
+        Try
+            odgovor = wSVC.OsvjeziStatusAktivno(gFirmaGUID, isAktivno, Skladiste, Artikal)
+            wSVC.Close()
+        Catch ex As Exception
+            wSVC.Abort()
+            GlobalServiceMessage("classCjenovnik-OsvjeziStatusAktivno", ex.ToString)
+        End Try
+        If Not String.IsNullOrWhiteSpace(odgovor) Then WarningMessage(odgovor)
+    End Sub
+
+    ''' <summary>
+    ''' Puts deleted price-list rows (the table of tblSkladCijene rows) back into the price list,
+    ''' into their own warehouses or, when NaPraznoSkladiste is not 0, into that one; a refusal is
+    ''' shown.
+    ''' </summary>
+    Friend Sub VratiArtikalCjenovniku(ByVal dt As DataTable, ByVal NaPraznoSkladiste As Short)
+        Dim odgovor As String = ""
+        Dim ds As New DataSet("Cjenovnik")
+        ds.Tables.Add(dt.Copy)
+        Dim wSVC As CloudArtikli.CloudArtikliClient = KlijentArtikli()
+        Try
+            odgovor = wSVC.VratiArtikalCjenovniku(gFirmaGUID, ds, NaPraznoSkladiste)
+            wSVC.Close()
+        Catch ex As Exception
+            wSVC.Abort()
+            GlobalServiceMessage("classCjenovnik-VratiArtikalCjenovniku", ex.ToString)
+        End Try
+        If Not String.IsNullOrWhiteSpace(odgovor) Then WarningMessage(odgovor)
+    End Sub
+
+    ''' <summary>Deletes the listed articles (xNiz) from the warehouse's price list; returns the service's refusal, empty on success.</summary>
+    Friend Shared Function Brisi(ByVal xNiz As String, ByVal Skladiste As Short) As String
+        Dim odgovor As String = ""
+        Dim wSVC As CloudArtikli.CloudArtikliClient = KlijentArtikli()
+        Try
+            odgovor = wSVC.BrisiArtikalIzCjenovnika(gFirmaGUID, xNiz, Skladiste)
+            wSVC.Close()
+        Catch ex As Exception
+            wSVC.Abort()
+            odgovor = ex.Message
+            GlobalServiceMessage("classCjenovnik-Brisi", ex.ToString)
+        End Try
+        Return odgovor
+    End Function
+
 End Class
