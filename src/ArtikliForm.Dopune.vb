@@ -3,6 +3,11 @@ Imports System.IO
 
 Partial Public Class ArtikliForm
 
+    ' The article kinds as ART_VRSTA and RGVrsta hold them (the codes of their LR captions).
+    Private Const artMaterijal As Short = 346
+    Private Const artUsluga As Short = 347
+    Private Const artPosebneUsluge As Short = 348
+
     ''' <summary>
     ''' Restores the grid layout saved in putDoXML and the window's size, place and start position
     ''' (keys "UserID|FormName|Setting"); a missing setting leaves the designer values.
@@ -47,6 +52,35 @@ Partial Public Class ArtikliForm
         If Not File.Exists(putDoXML) Then Exit Sub
         File.Delete(putDoXML)
         Me.Close()
+    End Sub
+
+    ''' <summary>Fills an MRU box with the values the articles already use in one column, each once, sorted.</summary>
+    Private Sub PopulateMRUIzArtikala(ByVal mru As DevExpress.XtraEditors.MRUEdit, ByVal kolona As String)
+        mru.Properties.Items.Clear()
+        Dim vrijednosti As New SortedSet(Of String)
+        For Each r As DataRow In classArtikal.cacheArtikli.Rows
+            If r.RowState = DataRowState.Deleted Then Continue For
+            If NullToPrazno(r(kolona)).Trim <> "" Then vrijednosti.Add(NullToPrazno(r(kolona)).Trim)
+        Next
+        For Each v As String In vrijednosti
+            mru.Properties.Items.Add(v)
+        Next
+    End Sub
+
+    Private Sub PopulateMRUMarka()
+        PopulateMRUIzArtikala(MRUMarka, "ART_MARKA")
+    End Sub
+
+    Private Sub PopulateMRURang()
+        PopulateMRUIzArtikala(MRURang, "ART_RANG")
+    End Sub
+
+    Private Sub PopulateMRUBrend()
+        PopulateMRUIzArtikala(mruBrend, "ART_BREND")
+    End Sub
+
+    Private Sub PopulateMRUZamjenski()
+        PopulateMRUIzArtikala(mruZamjenski, "ART_ZAMJENSKI")
     End Sub
 
 End Class

@@ -245,10 +245,11 @@ Public Enum VrsteDokumenata As Int16
 End Enum
 
 ''' <summary>
-''' Byte with no 0 member, so the default value of a field of this type is not a defined
-''' warehouse.
+''' The kinds of warehouse; 0 (SvaSkladista) stands for all of them, as ArtikliPoProizvodjacu
+''' uses it.
 ''' </summary>
 Public Enum VrsteSkladista As Byte
+    SvaSkladista = 0
     VeleprodajnoSkladiste = 1
     MaloprodajnoSkladiste = 2
     ProizvodnoSkladiste = 3

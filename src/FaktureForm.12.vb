@@ -564,7 +564,7 @@ Partial Public Class FaktureForm
         If nType IsNot Nothing Then
             pravoAuSkladistu = nType.GetValue(tlvVrstaPrava)
         End If
-        If vrstaDokumenta = FaktureForm.VrsteDokumenata.MaloprodajneFakture Or vrstaDokumenta = FaktureForm.VrsteDokumenata.VeleprodajneFakture Or vrstaDokumenta = FaktureForm.VrsteDokumenata.ProizvodneFakture Then
+        If vrstaDokumenta = VrsteDokumenata.MaloprodajneFakture Or vrstaDokumenta = VrsteDokumenata.VeleprodajneFakture Or vrstaDokumenta = VrsteDokumenata.ProizvodneFakture Then
             trenutnoPravo = GetUser.UserRights(gFirmaGUID).Racuni
         Else
             trenutnoPravo = GetUser.UserRights(gFirmaGUID).Predracuni
