@@ -419,9 +419,18 @@ Partial Module modPomocneFunkcije
     End Function
 
     ''' <summary>
-    ''' AES (kljuc i IV iz SHA-256 kljuca), rezultat u Base64. Bez kljuca koristi gRegName.
+    ''' AES (kljuc i IV iz SHA-256 kljuca), rezultat u Base64. Bez kljuca koristi gRegName. Prazan
+    ''' kljuc (String.Empty) dobija novi kljuc od 8 znakova, koji pozivalac stavlja ispred teksta.
     ''' </summary>
-    Friend Function EncryptString(ByVal Tekst As String, Optional ByVal Kljuc As String = "") As String
+    Friend Function EncryptString(ByVal Tekst As String, Optional ByRef Kljuc As String = Nothing) As String
+        If Kljuc IsNot Nothing AndAlso Kljuc.Length = 0 Then
+            Dim znakovi = "ABCDEFGHJKLMNPQRSTUVWXYZabcdefghijkmnopqrstuvwxyz23456789"
+            Dim bajtovi(7) As Byte
+            Using rng As RandomNumberGenerator = RandomNumberGenerator.Create()
+                rng.GetBytes(bajtovi)
+            End Using
+            Kljuc = New String(bajtovi.Select(Function(b) znakovi(b Mod znakovi.Length)).ToArray())
+        End If
         Using aes As Aes = Aes.Create()
             aes.Key = KljucKriptovanja(Kljuc, 32)
             aes.IV = KljucKriptovanja(StrReverse(NullToPrazno(If(String.IsNullOrEmpty(Kljuc), gRegName, Kljuc))), 16)
@@ -478,7 +487,8 @@ Partial Module modPomocneFunkcije
     ''' </summary>
     Friend Function Drow_DT(ByVal Slog As DataRow, Optional ByVal SaPromjenama As Boolean = False) As DataTable
         Dim dt As DataTable = Slog.Table.Clone
-        dt.ImportRow(Slog)
+        ' ImportRow copies nothing from a row that was made with NewRow and not yet added.
+        If Slog.RowState = DataRowState.Detached Then dt.Rows.Add(Slog.ItemArray) Else dt.ImportRow(Slog)
         If Not SaPromjenama Then dt.AcceptChanges()
         Return dt
     End Function
