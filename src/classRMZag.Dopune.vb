@@ -483,4 +483,44 @@ Partial Public Class classRMZag
 
 #End Region
 
+#Region "Prijenosnice i načini plaćanja"
+
+    ''' <summary>Deletes the transfer ZagID; a refusal from the service is shown.</summary>
+    Friend Shared Sub DeletePrijenosnicu(ByVal ZagID As Integer, ByVal bImaDDC As Boolean)
+        Dim odgovor As String = ""
+        Dim wSVC As CloudRM.CloudRMClient = KlijentRM()
+        Try
+            odgovor = wSVC.DeleteZagPri(gFirmaGUID, ZagID, bImaDDC)
+            wSVC.Close()
+        Catch ex As Exception
+            wSVC.Abort()
+            Call GlobalServiceMessage("classRMZag-DeletePrijenosnicu", ex.ToString)
+        End Try
+        If Not String.IsNullOrWhiteSpace(odgovor) Then ErrorMessage(odgovor)
+    End Sub
+
+    ''' <summary>
+    ''' The transfer headers loaded on the caller's (background) thread and handed to the
+    ''' screen's PopulateGridZagPrekoKlaseCallBack on the screen's thread; a closed screen is ignored.
+    ''' </summary>
+    Friend Shared Sub PopulateGridZagPrijenosniceBG(ByVal forma As PrijenosniceForm, ByVal Konto As String, ByVal VD As Short, ByVal Vrsta As Short, ByVal Godina As Short, ByVal Mjesec As Short)
+        Dim dt As DataTable = PopulateGridZagPrijenosnice(Konto, VD, Vrsta, Godina, Mjesec)
+        Try
+            forma.Invoke(New CallClientFinal(AddressOf forma.PopulateGridZagPrekoKlaseCallBack), dt, String.Empty)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>The payment lines (ways of payment) of the invoice ZagID.</summary>
+    Friend Shared Function PopulateGridNacinaPlacanjaShared(ByVal ZagID As Integer) As DataTable
+        Return Faktura_NP_Direkt(ZagID)
+    End Function
+
+    ''' <summary>The payment lines (ways of payment) of the invoice ZagID.</summary>
+    Friend Function PopulateGridNacinaPlacanja(ByVal ZagID As Integer) As DataTable
+        Return Faktura_NP_Direkt(ZagID)
+    End Function
+
+#End Region
+
 End Class
