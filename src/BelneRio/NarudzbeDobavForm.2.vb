@@ -204,7 +204,7 @@ Partial Public Class NarudzbeDobavForm
     ''' value previews RMIzdatnica with the plain ORDER BY, and nacin 111 sets its rotation flag to
     ''' 1.
     ''' </summary>
-    Private Sub Printaj(nacin As Short, Optional ForceBarCode As Boolean = False, Optional ForcePaketno As Boolean = False)
+    Private Sub Printaj(Optional nacin As Short = 0, Optional ForceBarCode As Boolean = False, Optional ForcePaketno As Boolean = False)
 
         Dim xNaslov As String = LR(1172, -1).ToUpper
         Dim xSifra As Integer = GVZag.GetFocusedRowCellValue(colRMZ_ID)
