@@ -1,0 +1,88 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Drawing
+Imports System.Windows.Forms
+Imports LineWin
+
+' Forms and reports of the program used as a person uses them, on the DevExpress stand-in under Xvfb, with
+' their data from the stand-in cloud server (stubs/CloudServer) on the address of app.config (127.0.0.1:8733).
+Public Class StandInUseTests
+    Implements IDisposable
+
+    Private ReadOnly server As CloudServer.Server
+    Private ReadOnly seed As String = Path.Combine(Path.GetTempPath(), "dxseed" & Guid.NewGuid().ToString("N"))
+
+    Public Sub New()
+        Directory.CreateDirectory(seed)
+        Dim ami As New DataSet("AMIUredjaja")
+        Dim t = ami.Tables.Add("AMI")
+        t.Columns.Add("AMI_ANDROIDID") : t.Columns.Add("AMI_NAZIV") : t.Columns.Add("AMI_KORISNIK")
+        t.Columns.Add("AMI_PRVAPRIJAVA", GetType(Date)) : t.Columns.Add("AMI_ZADNJAPRIJAVA", GetType(Date))
+        t.Rows.Add("a1b2c3", "Tablet skladište", "marko", #2026-01-05#, #2026-12-01#)
+        t.Rows.Add("d4e5f6", "Telefon teren", "ana", #2026-02-10#, #2026-12-10#)
+        t.Rows.Add("0a9b8c", "Kasa 2", "ivan", #2026-03-15#, #2026-12-12#)
+        ami.WriteXml(Path.Combine(seed, "AMIUredjaja.xml"), XmlWriteMode.WriteSchema)
+
+        server = New CloudServer.Server(8733, seed, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+        modConstants.gFirmaGUID = "7d0c4e1a92b34f6a8e5b1c2d3f4a5b6c"
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        server.Stop()
+        Directory.Delete(seed, True)
+    End Sub
+
+    ' A person's click on a cell of the grid's hosted DataGridView (mouse down, up and click at the cell's centre).
+    Private Shared Sub Klikni(ByVal grid As Control, ByVal red As Integer, ByVal kolona As Integer, Optional ByVal klikova As Integer = 1)
+        Dim host = CType(grid.Controls.OfType(Of DataGridView)().First(), DataGridView)
+        Dim r = host.GetCellDisplayRectangle(kolona, red, False)
+        Dim x = r.Left + r.Width \ 2, y = r.Top + r.Height \ 2
+        For i = 1 To klikova
+            Dim e As New MouseEventArgs(MouseButtons.Left, i, x, y, 0)
+            For Each m In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+                GetType(DataGridView).GetMethod(m, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(host, {e})
+            Next
+            If i = 2 Then GetType(DataGridView).GetMethod("OnMouseDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(host, {e})
+        Next
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Sub Slikaj(ByVal f As Form, ByVal ime As String)
+        f.Refresh() : Application.DoEvents() : Threading.Thread.Sleep(300) : Application.DoEvents()
+        Process.Start("import", "-window root /tmp/" & ime & ".png").WaitForExit()
+    End Sub
+
+    <Fact>
+    Public Sub AmiDevicesGridShowsTheServersRowsAndFocusesTheClickedOne()
+        Using f As New CRMAMIUredjaji
+            f.Show()
+            Application.DoEvents()
+            Slikaj(f, "ami_grid")
+            Assert.Equal(3, f.gvUredjaji.RowCount)
+            Klikni(f.GCUredjaji, 1, 0)
+            Assert.Equal(1, f.gvUredjaji.FocusedRowHandle)
+            Assert.Equal("d4e5f6", f.gvUredjaji.GetFocusedRowCellValue(f.colAMI_ANDROIDID))
+            Assert.Equal("Telefon teren", f.gvUredjaji.GetRowCellValue(f.gvUredjaji.FocusedRowHandle, f.colAMI_NAZIV))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AmiDeviceOpenedByDoubleClickIsRenamedThroughItsFields()
+        Using f As New CRMAMIUredjaji
+            f.Show()
+            Application.DoEvents()
+            Klikni(f.GCUredjaji, 2, 1, 2)
+            Assert.True(f.gcUredjaj.Visible)
+            Assert.Equal("0a9b8c", f.txtAndroidID.Text)
+            Assert.Equal("Kasa 2", f.txtNaziv.Text)
+            f.txtNaziv.Text = "Kasa 2 - šank"
+            Slikaj(f, "ami_edit")
+            f.btnSnimi.PerformClick()
+            Application.DoEvents()
+            Assert.False(f.gcUredjaj.Visible)
+            Assert.Equal("Kasa 2 - šank", f.gvUredjaji.GetRowCellValue(2, f.colAMI_NAZIV))
+        End Using
+    End Sub
+
+End Class
