@@ -22,6 +22,12 @@ Public Class StandInUseTests
         t.Rows.Add("d4e5f6", "Telefon teren", "ana", #2026-02-10#, #2026-12-10#)
         t.Rows.Add("0a9b8c", "Kasa 2", "ivan", #2026-03-15#, #2026-12-12#)
         ami.WriteXml(Path.Combine(seed, "AMIUredjaja.xml"), XmlWriteMode.WriteSchema)
+        Dim plocice As New DataSet("StalnaPlocice")
+        Dim p = plocice.Tables.Add("DTFIELED5")
+        p.Columns.Add("F1") : p.Columns.Add("F2") : p.Columns.Add("F4") : p.Columns.Add("NAPOMENA")
+        p.Rows.Add("060106", "Laptop Dell Latitude", "kom", "Ured 12")
+        p.Rows.Add("060107", "Printer HP LaserJet", "kom", "Recepcija")
+        plocice.WriteXml(Path.Combine(seed, "StalnaPlocice.xml"), XmlWriteMode.WriteSchema)
 
         server = New CloudServer.Server(8733, seed, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
         server.Start()
@@ -83,6 +89,30 @@ Public Class StandInUseTests
             Assert.False(f.gcUredjaj.Visible)
             Assert.Equal("Kasa 2 - šank", f.gvUredjaji.GetRowCellValue(2, f.colAMI_NAZIV))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub FixedAssetTagsPrintTheServersAssetsWithTheirNotes()
+        ' PlociceReport compiles but src/NotYetBuilt.props still lists it; it is reached by name until it comes off.
+        Dim r As Object = Activator.CreateInstance(GetType(ZingPOSQRReport).Assembly.GetType("LineWin.PlociceReport", True), "", True)
+        r.CreateDocument()
+        Assert.Equal(1, r.Pages.Count)
+        Dim fajl = Path.Combine(Path.GetTempPath(), "plocice" & Guid.NewGuid().ToString("N"))
+        r.PrintingSystem.ExportOptions.PrintPreview.ShowOptionsBeforeExport = False
+        r.PrintingSystem.ExportOptions.PrintPreview.DefaultFileName = fajl
+        r.PrintingSystem.ExecCommand(DevExpress.XtraPrinting.PrintingSystemCommand.ExportPdf)
+        Using pdf = UglyToad.PdfPig.PdfDocument.Open(fajl & ".pdf")
+            Dim tekst = String.Join(" ", pdf.GetPages().Select(Function(s) s.Text))
+            For Each v In {"060106", "Laptop Dell Latitude", "Ured 12", "060107", "Printer HP LaserJet", "Recepcija"}
+                Assert.Contains(v, tekst)
+            Next
+        End Using
+        File.Delete(fajl & ".pdf")
+        Dim pt As New DevExpress.XtraReports.UI.ReportPrintTool(r, False)
+        pt.ShowRibbonPreview()
+        Slikaj(pt.PreviewRibbonForm, "plocice_preview")
+        Assert.True(pt.PreviewRibbonForm.Visible)
+        pt.PreviewRibbonForm.Close()
     End Sub
 
 End Class

@@ -429,7 +429,10 @@ Namespace DevExpress.XtraReports.UI
             For Each c In b.Controls.ToList()
                 RaiseBeforePrint(c)
             Next
-            If b.BackColor.A > 0 Then items.Add(New PageItem With {.Kind = ItemKind.Box, .Bounds = New RectangleF(0, 0, (pageW - mL - mR) * k, b.HeightF * k), .BackColor = b.BackColor, .RowKey = rowKey})
+            ' a multi-column detail band is as wide as one of its columns
+            Dim boxW As Single = pageW - mL - mR, colW As Single
+            If TypeOf b Is DetailBand AndAlso Columns(CType(b, DetailBand), colW) > 1 Then boxW = colW
+            If b.BackColor.A > 0 Then items.Add(New PageItem With {.Kind = ItemKind.Box, .Bounds = New RectangleF(0, 0, boxW * k, b.HeightF * k), .BackColor = b.BackColor, .RowKey = rowKey})
             Dim placed As New List(Of Tuple(Of XRControl, List(Of PageItem), Single))
             For Each c In b.Controls.ToList()
                 Dim own As New List(Of PageItem)
