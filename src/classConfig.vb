@@ -8,7 +8,7 @@
 ''' Both files have fixed names, so calls must not overlap.
 ''' </summary>
 Public Class classConfig
-    Implements IDisposable
+    Inherits classFiskalniTXT
 
     Private Const KOMANDA_OTVORI_RACUN As String = "48,1,______,_,__;"
     Private Const KOMANDA_STAVKA As String = "49,1,______,_,__;"
@@ -21,11 +21,11 @@ Public Class classConfig
     Private Const KOMANDA_NEFISKALNI_ZATVORI As String = "39,1,______,_,__;"
     Private Const KOMANDA_IZVJESTAJ As String = "69,1,______,_,__;"
     Private Const KOMANDA_NOVAC As String = "70,1,______,_,__;"
-    Private Const KOMANDA_PERIODICNI As String = "94,1,______,_,__;"
+    Protected Const KOMANDA_PERIODICNI As String = "94,1,______,_,__;"
     Private Const KOMANDA_DUPLIKAT As String = "109,1,______,_,__;"
 
     Private Const FAJL_RACUN As String = "Prodaja.txt"
-    Private Const FAJL_KOMANDE As String = "Komande.txt"
+    Protected Const FAJL_KOMANDE As String = "Komande.txt"
 
     ''' <summary>
     ''' Wholesale (VS other than 2) or retail (VS = 2) receipt of an invoice. A non-empty RF makes it
@@ -239,52 +239,5 @@ Public Class classConfig
             linije.Add(KOMANDA_PLACANJE & CShort(drNP("TIP")) & ";" & Broj(uplata, 2) & ";")
         Next
     End Sub
-
-    ''' <summary>
-    ''' An unsigned amount with a dot and the given number of decimals, whatever the Windows locale:
-    ''' 11.7 with 2 gives "11.70".
-    ''' </summary>
-    Private Function Broj(ByVal Iznos As Object, ByVal Decimala As Integer) As String
-        Return Math.Abs(FMDec(CDec(NullToNula(Iznos)), Decimala)).ToString("F" & Decimala, Globalization.CultureInfo.InvariantCulture)
-    End Function
-
-    ''' <summary>
-    ''' Writes the lines to TEMP and copies the file into OutFolder, replacing a file of that name
-    ''' still waiting there, so the printer never reads a half-written file. OutFolder must end with
-    ''' a separator. strErr is set when TEMP cannot be written; errors from the copy propagate.
-    ''' </summary>
-    Private Sub PosaljiPrinteru(ByVal OutFolder As String, ByVal ImeFajla As String, ByVal linije As List(Of String), ByRef strErr As String)
-        Dim nazivFajla As String = IO.Path.GetTempPath & ImeFajla
-        If IO.File.Exists(nazivFajla) Then IO.File.Delete(nazivFajla)
-        Try
-            ' Encoding.Default writes in the machine's ANSI code page, as for the F-Link files.
-            IO.File.WriteAllLines(nazivFajla, linije, System.Text.Encoding.Default)
-        Catch ex As Exception
-            strErr = "Imate problem sa pisanjem u TEMP Folder na vašem računaru. Pitajte sistem administratora da vam omogući pisanje u TEMP folder na računaru." & vbCrLf & "Dalje štampanje računa iz programa nije moguće po odabranom sistemu."
-            Exit Sub
-        End Try
-        IO.File.Copy(nazivFajla, OutFolder & ImeFajla, True)
-        IO.File.Delete(nazivFajla)
-    End Sub
-
-#Region "IDisposable Support"
-    Private disposedValue As Boolean ' To detect redundant calls
-
-    ' IDisposable
-    Protected Overridable Sub Dispose(disposing As Boolean)
-        If Not Me.disposedValue Then
-            If disposing Then
-            End If
-        End If
-        Me.disposedValue = True
-    End Sub
-
-    ' This code added by Visual Basic to correctly implement the disposable pattern.
-    Public Sub Dispose() Implements IDisposable.Dispose
-        ' Do not change this code.  Put cleanup code in Dispose(disposing As Boolean) above.
-        Dispose(True)
-        GC.SuppressFinalize(Me)
-    End Sub
-#End Region
 
 End Class
