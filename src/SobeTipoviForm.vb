@@ -2,12 +2,14 @@ Imports System.ServiceModel
 
 ''' <summary>
 ''' Tipovi soba hotela: lista kroz TipoviSoba_PopulateGrid, novi i izmjena kroz TipoviSoba_Snimi,
-''' brisanje kroz TipoviSoba_Brisi. Polja reda idu redom parametara snimanja (ID, NAZIV, NAZIV2,
+''' brisanje kroz TipoviSoba_Brisi; kategorije soba (SobeKategorijeForm, Kategorije = True) isto kroz
+''' KategorijeSoba_*. Polja reda idu redom parametara snimanja (ID, NAZIV, NAZIV2,
 ''' OPIS, OPIS2, AKTIVNO); prazan odgovor snimanja i brisanja znaci uspjeh.
 ''' </summary>
 Public Class SobeTipoviForm
     Private isNew As Boolean = True
     Private dsMain As New DataSet
+    Protected Kategorije As Boolean = False
 
     Private Function Klijent() As CloudHotel.CloudHotelClient
         Dim xws As New CloudHotel.CloudHotelClient
@@ -18,7 +20,7 @@ Public Class SobeTipoviForm
     End Function
 
     Private Sub SobeTipoviForm_Load(sender As Object, e As EventArgs) Handles Me.Load
-        Me.Text = LR(148) & " - " & LR(2695, -1) & " (Front Desk:" & gHotel_ObjekatID & ")"
+        Me.Text = LR(148) & " - " & LR(If(Kategorije, 1125, 2695), -1) & " (Front Desk:" & gHotel_ObjekatID & ")"
         btnNovi.Text = LR(157, 0)
         btnSnimi.Text = LR(162, 0)
         btnBrisi.Text = LR(159, 0)
@@ -35,10 +37,10 @@ Public Class SobeTipoviForm
     Friend Sub PopulateGrid()
         Try
             Dim xws = Klijent()
-            dsMain = xws.TipoviSoba_PopulateGrid(gFirmaGUID)
+            dsMain = If(Kategorije, xws.KategorijeSoba_PopulateGrid(gFirmaGUID), xws.TipoviSoba_PopulateGrid(gFirmaGUID))
             xws.Close()
         Catch ex As Exception
-            GlobalServiceMessage("SobeTipoviForm-PopulateGrid", ex.ToString)
+            GlobalServiceMessage(Me.GetType.Name & "-PopulateGrid", ex.ToString)
             Exit Sub
         End Try
         If dsMain IsNot Nothing AndAlso dsMain.Tables.Count > 0 Then GControl.DataSource = dsMain.Tables(0)
@@ -79,10 +81,14 @@ Public Class SobeTipoviForm
         Dim vrati As String
         Try
             Dim xws = Klijent()
-            vrati = xws.TipoviSoba_Snimi(gFirmaGUID, isNew, txtID.Text.Trim, txtNaziv.Text, txtNaziv2.Text, txtOpis.Text, txtOpis2.Text, CShort(If(chkAktivno.Checked, 1, 0)), gHotel_ObjekatID)
+            If Kategorije Then
+                vrati = xws.KategorijeSoba_Snimi(gFirmaGUID, isNew, txtID.Text.Trim, txtNaziv.Text, txtNaziv2.Text, txtOpis.Text, txtOpis2.Text, CShort(If(chkAktivno.Checked, 1, 0)), gHotel_ObjekatID)
+            Else
+                vrati = xws.TipoviSoba_Snimi(gFirmaGUID, isNew, txtID.Text.Trim, txtNaziv.Text, txtNaziv2.Text, txtOpis.Text, txtOpis2.Text, CShort(If(chkAktivno.Checked, 1, 0)), gHotel_ObjekatID)
+            End If
             xws.Close()
         Catch ex As Exception
-            GlobalServiceMessage("SobeTipoviForm-Snimi", ex.ToString)
+            GlobalServiceMessage(Me.GetType.Name & "-Snimi", ex.ToString)
             Return False
         End Try
         If NullToPrazno(vrati) <> "" Then
@@ -104,10 +110,10 @@ Public Class SobeTipoviForm
         Dim vrati As String
         Try
             Dim xws = Klijent()
-            vrati = xws.TipoviSoba_Brisi(gFirmaGUID, ID)
+            vrati = If(Kategorije, xws.KategorijeSoba_Brisi(gFirmaGUID, ID), xws.TipoviSoba_Brisi(gFirmaGUID, ID))
             xws.Close()
         Catch ex As Exception
-            GlobalServiceMessage("SobeTipoviForm-Brisi", ex.ToString)
+            GlobalServiceMessage(Me.GetType.Name & "-Brisi", ex.ToString)
             Return False
         End Try
         If NullToPrazno(vrati) <> "" Then
