@@ -1,7 +1,8 @@
 ''' <summary>
 ''' Vrste djelatnosti (nekretnine): lista iz servisa (classVrsteDjelatnosti.PopulateGrid, CloudReal
 ''' VrstaDjelatnosti_PopulateGrid), novi/izmjena (classVrsteDjelatnosti.Snimi) i brisanje
-''' (classVrsteDjelatnosti.Brisi). Prva kolona liste je ID zapisa.
+''' (classVrsteDjelatnosti.Brisi); vrste izvedbe (VrstaIzvedbeForm, Izvedbe = True) isto kroz
+''' classVrstaIzvedbe. Prva kolona liste je ID zapisa.
 ''' </summary>
 Public Class VrstaDjelatnostiForm
 
@@ -11,6 +12,7 @@ Public Class VrstaDjelatnostiForm
     Private dvLista As DataView
     Private dtUredi As DataTable
     Private isNovi As Boolean
+    Protected Izvedbe As Boolean = False
 
     Private Sub VrstaDjelatnostiForm_Load(sender As Object, e As EventArgs) Handles Me.Load
         btnIzlaz.Text = LR(15, 0)
@@ -20,7 +22,7 @@ Public Class VrstaDjelatnostiForm
     End Sub
 
     Friend Sub PopulateGrid()
-        Dim ds As DataSet = classVrsteDjelatnosti.PopulateGrid()
+        Dim ds As DataSet = If(Izvedbe, classVrstaIzvedbe.PopulateGrid(), classVrsteDjelatnosti.PopulateGrid())
         dtLista = If(ds IsNot Nothing AndAlso ds.Tables.Count > 0, ds.Tables(0), New DataTable)
         dvLista = New DataView(dtLista)
         GCLista.DataSource = dvLista
@@ -66,7 +68,7 @@ Public Class VrstaDjelatnostiForm
         If dtUredi Is Nothing OrElse dtUredi.Rows.Count = 0 Then Return False
         Dim ds As New DataSet
         ds.Tables.Add(dtUredi.Copy)
-        classVrsteDjelatnosti.Snimi(isNovi, ds)
+        If Izvedbe Then classVrstaIzvedbe.Snimi(isNovi, ds) Else classVrsteDjelatnosti.Snimi(isNovi, ds)
         dtUredi = Nothing
         GCUredi.DataSource = Nothing
         isNovi = False
@@ -83,7 +85,7 @@ Public Class VrstaDjelatnostiForm
         If red Is Nothing OrElse red.Table.Columns.Count = 0 Then Exit Sub
         ShowYesNo(LR(2362, -1) & " " & NullToPrazno(red(If(red.Table.Columns.Count > 1, 1, 0))) & "?", "", LR(21, -1), False)
         If gYesNo <> 1 Then Exit Sub
-        If classVrsteDjelatnosti.Brisi(CInt(NullToNula(red(0)))) Then PopulateGrid()
+        If If(Izvedbe, classVrstaIzvedbe.Brisi(CInt(NullToNula(red(0)))), classVrsteDjelatnosti.Brisi(CInt(NullToNula(red(0))))) Then PopulateGrid()
     End Sub
 
     Private Sub btnIzlaz_Click(sender As Object, e As EventArgs) Handles btnIzlaz.Click

@@ -1,94 +1,13 @@
 ''' <summary>
-''' Vrste izvedbe (nekretnine): lista iz servisa (classVrstaIzvedbe.PopulateGrid, CloudReal
-''' VrstaIzvedbe_PopulateGrid), novi/izmjena (classVrstaIzvedbe.Snimi) i brisanje
-''' (classVrstaIzvedbe.Brisi). Prva kolona liste je ID zapisa.
+''' Vrste izvedbe (nekretnine): isti ekran kao VrstaDjelatnostiForm, nad classVrstaIzvedbe (CloudReal
+''' VrstaIzvedbe_PopulateGrid).
 ''' </summary>
 Public Class VrstaIzvedbeForm
+    Inherits VrstaDjelatnostiForm
 
-    Friend myPosiljalac As String = ""
-
-    Private dtLista As DataTable
-    Private dvLista As DataView
-    Private dtUredi As DataTable
-    Private isNovi As Boolean
-
-    Private Sub VrstaIzvedbeForm_Load(sender As Object, e As EventArgs) Handles Me.Load
-        btnIzlaz.Text = LR(15, 0)
-        GVUredi.OptionsBehavior.Editable = True
-        btnIzaberi.Visible = False
-        PopulateGrid()
+    Public Sub New()
+        Izvedbe = True
+        Name = "VrstaIzvedbeForm"
+        Text = "Vrste izvedbe"
     End Sub
-
-    Friend Sub PopulateGrid()
-        Dim ds As DataSet = classVrstaIzvedbe.PopulateGrid()
-        dtLista = If(ds IsNot Nothing AndAlso ds.Tables.Count > 0, ds.Tables(0), New DataTable)
-        dvLista = New DataView(dtLista)
-        GCLista.DataSource = dvLista
-        Filtriraj()
-    End Sub
-
-    Private Sub Filtriraj()
-        If dvLista Is Nothing OrElse dtLista.Columns.Count < 2 Then Exit Sub
-        Dim tekst As String = NullToPrazno(txtTrazi.Text).Replace("'", "''")
-        dvLista.RowFilter = If(tekst = "", "", "Convert([" & dtLista.Columns(1).ColumnName & "], 'System.String') LIKE '%" & tekst & "%'")
-    End Sub
-
-    Private Sub txtTrazi_EditValueChanged(sender As Object, e As EventArgs) Handles txtTrazi.EditValueChanged
-        Filtriraj()
-    End Sub
-
-    Private Sub btnNovi_Click(sender As Object, e As EventArgs) Handles btnNovi.Click
-        dtUredi = dtLista.Clone
-        dtUredi.PrimaryKey = Nothing
-        For Each c As DataColumn In dtUredi.Columns
-            c.ReadOnly = False
-            c.AutoIncrement = False
-        Next
-        Dim red As DataRow = dtUredi.NewRow
-        If dtUredi.Columns.Count > 0 AndAlso {GetType(Integer), GetType(Long), GetType(Short)}.Contains(dtUredi.Columns(0).DataType) Then red(0) = 0
-        dtUredi.Rows.Add(red)
-        GCUredi.DataSource = dtUredi
-        isNovi = True
-    End Sub
-
-    Private Sub btnIzmjeni_Click(sender As Object, e As EventArgs) Handles btnIzmjeni.Click
-        Dim red As DataRow = GVLista.GetFocusedDataRow
-        If red Is Nothing Then Exit Sub
-        dtUredi = dtLista.Clone
-        dtUredi.PrimaryKey = Nothing
-        dtUredi.ImportRow(red)
-        GCUredi.DataSource = dtUredi
-        isNovi = False
-    End Sub
-
-    ''' <summary>Sends the row being edited to the service as a new record or a change.</summary>
-    Friend Function Snimi() As Boolean
-        If dtUredi Is Nothing OrElse dtUredi.Rows.Count = 0 Then Return False
-        Dim ds As New DataSet
-        ds.Tables.Add(dtUredi.Copy)
-        classVrstaIzvedbe.Snimi(isNovi, ds)
-        dtUredi = Nothing
-        GCUredi.DataSource = Nothing
-        isNovi = False
-        PopulateGrid()
-        Return True
-    End Function
-
-    Private Sub btnSnimi_Click(sender As Object, e As EventArgs) Handles btnSnimi.Click
-        If Snimi() Then Sviraj("SNIMI")
-    End Sub
-
-    Private Sub btnBrisi_Click(sender As Object, e As EventArgs) Handles btnBrisi.Click
-        Dim red As DataRow = GVLista.GetFocusedDataRow
-        If red Is Nothing OrElse red.Table.Columns.Count = 0 Then Exit Sub
-        ShowYesNo(LR(2362, -1) & " " & NullToPrazno(red(If(red.Table.Columns.Count > 1, 1, 0))) & "?", "", LR(21, -1), False)
-        If gYesNo <> 1 Then Exit Sub
-        If classVrstaIzvedbe.Brisi(CInt(NullToNula(red(0)))) Then PopulateGrid()
-    End Sub
-
-    Private Sub btnIzlaz_Click(sender As Object, e As EventArgs) Handles btnIzlaz.Click
-        Sviraj("OTKAZ")
-        Close()
-    End Sub
-
 End Class
