@@ -1,5 +1,4 @@
 Imports System.ServiceModel
-Imports DevExpress.XtraReports.UI
 
 ''' <summary>
 ''' Obrazac IKUL za artikal, period i niz skladista (IKULObrazac_Report); kolone izvjestaja su kolone
@@ -30,25 +29,7 @@ Public Class RMIKULObrazacReport
 
         Me.DataSource = DS
         Me.DataMember = DS.Tables(0).TableName
-        Kolone(DS.Tables(0))
-    End Sub
-
-    ''' <summary>Svaka kolona tabele: naslov u zaglavlju strane, vrijednost u detalju (iznosi na dvije decimale).</summary>
-    Private Sub Kolone(ByVal dt As DataTable)
-        If dt.Columns.Count = 0 Then Exit Sub
-        Dim sirina As Single = CSng(Math.Floor((PageWidth - Margins.Left - Margins.Right) / dt.Columns.Count))
-        Dim x As Single = 0
-        For Each col As DataColumn In dt.Columns
-            Dim iznos As Boolean = (col.DataType Is GetType(Decimal) OrElse col.DataType Is GetType(Double))
-            Dim naslov As New XRLabel With {.Text = col.ColumnName, .LocationFloat = New DevExpress.Utils.PointFloat(x, 0), .SizeF = New SizeF(sirina, 18),
-                                            .Borders = DevExpress.XtraPrinting.BorderSide.Bottom}
-            PageHeader.Controls.AddRange(New XRControl() {naslov})
-            Dim polje As New XRLabel With {.LocationFloat = New DevExpress.Utils.PointFloat(x, 0), .SizeF = New SizeF(sirina, 18)}
-            If iznos Then polje.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
-            polje.DataBindings.AddRange(New XRBinding() {New XRBinding("Text", Nothing, dt.TableName & "." & col.ColumnName, If(iznos, "{0:n2}", ""))})
-            Detail.Controls.AddRange(New XRControl() {polje})
-            x += sirina
-        Next
+        KoloneLabele(Me, PageHeader, Detail, DS.Tables(0))
     End Sub
 
 End Class

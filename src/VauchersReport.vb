@@ -1,5 +1,3 @@
-Imports DevExpress.XtraReports.UI
-
 ''' <summary>
 ''' Vaucheri boravka (posjete) PossID: FrontDesk_VauchersPrint hotelskog servisa.
 ''' Kolone izvjestaja su kolone tabele koju servis vrati.
@@ -29,23 +27,9 @@ Public Class VauchersReport
         End Try
         If sMessage <> "" Then WarningMessage(sMessage)
         If ds Is Nothing OrElse ds.Tables.Count = 0 Then Exit Sub
-        Kolone(ds.Tables(0))
+        KoloneTabele(ds.Tables(0), tblHeader, tblDetail)
         Me.DataSource = ds
         Me.DataMember = ds.Tables(0).TableName
-    End Sub
-
-    ''' <summary>One header cell and one bound detail cell per column of the table.</summary>
-    Private Sub Kolone(ByVal dt As DataTable)
-        Dim hRow As New XRTableRow
-        Dim dRow As New XRTableRow
-        For Each c As DataColumn In dt.Columns
-            hRow.Cells.Add(New XRTableCell With {.Text = c.ColumnName})
-            Dim cell As New XRTableCell
-            cell.DataBindings.Add(New XRBinding("Text", Nothing, dt.TableName & "." & c.ColumnName))
-            dRow.Cells.Add(cell)
-        Next
-        tblHeader.Rows.Add(hRow)
-        tblDetail.Rows.Add(dRow)
     End Sub
 
     Private Sub Resursi()
