@@ -40,15 +40,8 @@ Public Class VrstaDjelatnostiForm
     End Sub
 
     Private Sub btnNovi_Click(sender As Object, e As EventArgs) Handles btnNovi.Click
-        dtUredi = dtLista.Clone
-        dtUredi.PrimaryKey = Nothing
-        For Each c As DataColumn In dtUredi.Columns
-            c.ReadOnly = False
-            c.AutoIncrement = False
-        Next
-        Dim red As DataRow = dtUredi.NewRow
-        If dtUredi.Columns.Count > 0 AndAlso {GetType(Integer), GetType(Long), GetType(Short)}.Contains(dtUredi.Columns(0).DataType) Then red(0) = 0
-        dtUredi.Rows.Add(red)
+        dtUredi = TabelaZaUredjivanje(dtLista, Nothing)
+        If dtUredi.Columns.Count > 0 AndAlso {GetType(Integer), GetType(Long), GetType(Short)}.Contains(dtUredi.Columns(0).DataType) Then dtUredi.Rows(0)(0) = 0
         GCUredi.DataSource = dtUredi
         isNovi = True
     End Sub
@@ -56,9 +49,7 @@ Public Class VrstaDjelatnostiForm
     Private Sub btnIzmjeni_Click(sender As Object, e As EventArgs) Handles btnIzmjeni.Click
         Dim red As DataRow = GVLista.GetFocusedDataRow
         If red Is Nothing Then Exit Sub
-        dtUredi = dtLista.Clone
-        dtUredi.PrimaryKey = Nothing
-        dtUredi.ImportRow(red)
+        dtUredi = TabelaZaUredjivanje(dtLista, red)
         GCUredi.DataSource = dtUredi
         isNovi = False
     End Sub

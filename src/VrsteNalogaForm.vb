@@ -35,14 +35,7 @@ Public Class VrsteNalogaForm
 
     Private Sub Filtriraj()
         If dvLista Is Nothing OrElse Not Cache().Columns.Contains("VN") OrElse Not Cache().Columns.Contains("VN_NAZIV") Then Exit Sub
-        Dim tekst As String = NullToPrazno(txtTrazi.Text).TrimStart("-"c).Replace("'", "''")
-        If tekst = "" Then
-            dvLista.RowFilter = ""
-        ElseIf NullToPrazno(txtTrazi.Text).StartsWith("-") OrElse False Then
-            dvLista.RowFilter = "VN_NAZIV LIKE '%" & tekst & "%'"
-        Else
-            dvLista.RowFilter = "Convert(VN, 'System.String') LIKE '" & tekst & "%'"
-        End If
+        dvLista.RowFilter = FilterSifrarnika(txtTrazi.Text, "VN", "VN_NAZIV", False)
     End Sub
 
     Private Sub txtTrazi_EditValueChanged(sender As Object, e As EventArgs) Handles txtTrazi.EditValueChanged
@@ -50,13 +43,7 @@ Public Class VrsteNalogaForm
     End Sub
 
     Private Sub btnNovi_Click(sender As Object, e As EventArgs) Handles btnNovi.Click
-        dtUredi = Cache().Clone
-        dtUredi.PrimaryKey = Nothing
-        For Each c As DataColumn In dtUredi.Columns
-            c.ReadOnly = False
-            c.AutoIncrement = False
-        Next
-        dtUredi.Rows.Add(dtUredi.NewRow)
+        dtUredi = TabelaZaUredjivanje(Cache(), Nothing)
         GCUredi.DataSource = dtUredi
         isNovi = True
     End Sub
@@ -64,9 +51,7 @@ Public Class VrsteNalogaForm
     Private Sub btnIzmjeni_Click(sender As Object, e As EventArgs) Handles btnIzmjeni.Click
         Dim red As DataRow = GVLista.GetFocusedDataRow
         If red Is Nothing Then Exit Sub
-        dtUredi = Cache().Clone
-        dtUredi.PrimaryKey = Nothing
-        dtUredi.ImportRow(red)
+        dtUredi = TabelaZaUredjivanje(Cache(), red)
         GCUredi.DataSource = dtUredi
         isNovi = False
     End Sub
@@ -74,20 +59,8 @@ Public Class VrsteNalogaForm
     ''' <summary>Saves the row being edited: as a new row of the cache, or over the row it was taken from.</summary>
     Friend Function Snimi() As Boolean
         If dtUredi Is Nothing OrElse dtUredi.Rows.Count = 0 Then Return False
-        Dim izvor As DataRow = dtUredi.Rows(0)
-        Dim red As DataRow
-        If isNovi Then
-            red = Cache().NewRow
-        Else
-            red = Nothing
-            For Each r As DataRow In Cache().Rows
-                If Object.Equals(r("VN"), izvor("VN")) OrElse NullToPrazno(r("VN")) = NullToPrazno(izvor("VN")) Then red = r : Exit For
-            Next
-            If red Is Nothing Then Return False
-        End If
-        For Each c As DataColumn In dtUredi.Columns
-            If Not IsDBNull(izvor(c)) OrElse Cache().Columns(c.ColumnName).AllowDBNull Then red(c.ColumnName) = izvor(c)
-        Next
+        Dim red As DataRow = RedUKesu(Cache(), dtUredi.Rows(0), isNovi, "VN")
+        If red Is Nothing Then Return False
         classVrsteNaloga.Snimi(isNovi, red)
         dtUredi = Nothing
         GCUredi.DataSource = Nothing
