@@ -1,5 +1,4 @@
 Imports System.ServiceModel
-Imports DevExpress.XtraPrinting
 
 ''' <summary>
 ''' Lista dolazaka (MyPosiljalac "Arrival"), odlazaka ("Departure") ili dnevnik ("Dnevnik") hotelskog
@@ -47,20 +46,12 @@ Public Class ArrivalForm
         If dsMain IsNot Nothing AndAlso dsMain.Tables.Count > 0 Then GControl.DataSource = dsMain.Tables(0)
     End Sub
 
-    Private Sub Printaj()
-        Dim Link As New DevExpress.XtraPrinting.PrintableComponentLink(New System.ComponentModel.Container)
-        Link.PrintingSystem = New PrintingSystem
-        Link.Component = GControl
-        Link.CreateDocument()
-        Link.ShowRibbonPreview(Me.LookAndFeel)
-    End Sub
-
     Private Sub btnPrikazi_Click(sender As Object, e As EventArgs) Handles btnPrikazi.Click
         PopulateGC()
     End Sub
 
     Private Sub btnPrintaj_Click(sender As Object, e As EventArgs) Handles btnPrintaj.Click
-        Printaj()
+        PrintajGrid(GControl, Me.LookAndFeel)
     End Sub
 
     Private Sub btnIzlaz_Click(sender As Object, e As EventArgs) Handles btnIzlaz.Click

@@ -1,5 +1,4 @@
 Imports System.ServiceModel
-Imports DevExpress.XtraPrinting
 
 ''' <summary>
 ''' Izvjestaj o partnerima zakupa: kupci (MyPosiljalc "Kupci") kroz Statistika_Kup, dobavljaci
@@ -38,20 +37,12 @@ Public Class RealPivotPartnerForm
         If ds IsNot Nothing AndAlso ds.Tables.Count > 0 Then GControl.DataSource = ds.Tables(0)
     End Sub
 
-    Private Sub Printaj()
-        Dim Link As New DevExpress.XtraPrinting.PrintableComponentLink(New System.ComponentModel.Container)
-        Link.PrintingSystem = New PrintingSystem
-        Link.Component = GControl
-        Link.CreateDocument()
-        Link.ShowRibbonPreview(Me.LookAndFeel)
-    End Sub
-
     Private Sub btnOsvjezi_Click(sender As Object, e As EventArgs) Handles btnOsvjezi.Click
         PopulateGrid()
     End Sub
 
     Private Sub btnPrintaj_Click(sender As Object, e As EventArgs) Handles btnPrintaj.Click
-        Printaj()
+        PrintajGrid(GControl, Me.LookAndFeel)
     End Sub
 
     Private Sub btnIzlaz_Click(sender As Object, e As EventArgs) Handles btnIzlaz.Click
