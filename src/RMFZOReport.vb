@@ -1,15 +1,20 @@
 Imports System.ServiceModel
 
 ''' <summary>
-''' FZO izvjestaj za period i niz skladista (FZO_Report); kolone izvjestaja su kolone tabele koju servis vrati.
+''' FZO izvjestaj za period i niz skladista (FZO_Report; ZZO_Report za RMZZOReport); kolone izvjestaja su
+''' kolone tabele koju servis vrati.
 ''' </summary>
 Public Class RMFZOReport
 
     Public Sub New(ByVal OdDat As Date, ByVal DoDat As Date, ByVal NizSkladista As String)
+        Me.New(OdDat, DoDat, NizSkladista, False)
+    End Sub
+
+    Protected Sub New(ByVal OdDat As Date, ByVal DoDat As Date, ByVal NizSkladista As String, ByVal ZZO As Boolean)
         InitializeComponent()
 
         txtMojaFirma.Text = GetFirma.FirmaIme
-        txtTitle.Text = "FZO"
+        txtTitle.Text = If(ZZO, "ZZO", "FZO")
         txtSubTitle.Text = String.Format("{0}:{1}  {2}:{3}", LR(608), FormatDateTime(OdDat, DateFormat.ShortDate), LR(609), FormatDateTime(DoDat, DateFormat.ShortDate))
 
         Dim DS As DataSet = Nothing
@@ -19,10 +24,10 @@ Public Class RMFZOReport
         CloudClient.ClientCredentials.UserName.Password = gAutoLoginPassword
         CloudClient.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudRM5"))
         Try
-            DS = CloudClient.FZO_Report(gFirmaGUID, OdDat, DoDat, NizSkladista, sMessage)
+            DS = If(ZZO, CloudClient.ZZO_Report(gFirmaGUID, OdDat, DoDat, NizSkladista, sMessage), CloudClient.FZO_Report(gFirmaGUID, OdDat, DoDat, NizSkladista, sMessage))
             CloudClient.Close()
         Catch ex As Exception
-            GlobalServiceMessage("RMFZOReport", ex.ToString)
+            GlobalServiceMessage(Me.GetType.Name, ex.ToString)
             Exit Sub
         End Try
         If Not String.IsNullOrWhiteSpace(sMessage) Then
