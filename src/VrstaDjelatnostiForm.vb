@@ -40,8 +40,7 @@ Public Class VrstaDjelatnostiForm
     End Sub
 
     Private Sub btnNovi_Click(sender As Object, e As EventArgs) Handles btnNovi.Click
-        dtUredi = TabelaZaUredjivanje(dtLista, Nothing)
-        If dtUredi.Columns.Count > 0 AndAlso {GetType(Integer), GetType(Long), GetType(Short)}.Contains(dtUredi.Columns(0).DataType) Then dtUredi.Rows(0)(0) = 0
+        dtUredi = TabelaZaUredjivanje(dtLista, Nothing, True)
         GCUredi.DataSource = dtUredi
         isNovi = True
     End Sub

@@ -17,9 +17,9 @@ Friend Module modSifrarnikUredi
 
     ''' <summary>
     ''' A copy of the list's columns to edit one row in: with the values of Red, or, with Red Nothing,
-    ''' one empty new row with every column writable.
+    ''' one empty new row with every column writable (NulaUKljuc: a whole-number first column holds 0).
     ''' </summary>
-    Friend Function TabelaZaUredjivanje(ByVal Lista As DataTable, ByVal Red As DataRow) As DataTable
+    Friend Function TabelaZaUredjivanje(ByVal Lista As DataTable, ByVal Red As DataRow, Optional ByVal NulaUKljuc As Boolean = False) As DataTable
         Dim dt As DataTable = Lista.Clone
         dt.PrimaryKey = Nothing
         If Red IsNot Nothing Then
@@ -30,7 +30,9 @@ Friend Module modSifrarnikUredi
             c.ReadOnly = False
             c.AutoIncrement = False
         Next
-        dt.Rows.Add(dt.NewRow)
+        Dim novi As DataRow = dt.NewRow
+        If NulaUKljuc AndAlso dt.Columns.Count > 0 AndAlso {GetType(Integer), GetType(Long), GetType(Short)}.Contains(dt.Columns(0).DataType) Then novi(0) = 0
+        dt.Rows.Add(novi)
         Return dt
     End Function
 
