@@ -20,4 +20,9 @@ Partial Public Class POSForm
         mojPuniEkran = PuniEkran
     End Sub
 
+    ''' <summary>Shows the receipt total in the total label.</summary>
+    Private Sub PostaviIznos(ByVal iznos As Decimal)
+        lblZbir.Text = FormatNumber(iznos, 2)
+    End Sub
+
 End Class

@@ -4,4 +4,7 @@ Partial Public Class RMNarudzbeKupacaForm
 
     Public Delegate Sub ToDoDelegat()
 
+    ''' <summary>The combo loading run through BeginInvoke (PopulateComboBoxova).</summary>
+    Private Delegate Sub ComboDelegat()
+
 End Class
