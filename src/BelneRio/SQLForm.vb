@@ -1017,7 +1017,7 @@ Public Class SQLForm
             jsonText = proxy.GetJSONText(gFirmaGUID, "us_JSON1")
             proxy.Close()
             GControl.DataSource = Nothing
-            GControl.DataSource = jsonText.ToArray(Of Char)
+            GControl.DataSource = jsonText.ToArray()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -22,9 +22,13 @@ Namespace DevExpress.XtraEditors.Mask
             _mask = mask
         End Sub
 
-        ' Sets one setting by name; "mask" is the edit mask.
-        Public Sub [Set](name As String, value As String)
-            If String.Equals(name, "mask", StringComparison.OrdinalIgnoreCase) Then _mask.EditMask = value
+        ' Sets one setting by name: "mask" is the edit mask; "MaskManagerType" NumericMaskManager makes the mask numeric.
+        Public Sub [Set](name As String, value As Object)
+            If String.Equals(name, "mask", StringComparison.OrdinalIgnoreCase) Then
+                _mask.EditMask = CStr(value)
+            ElseIf String.Equals(name, "MaskManagerType", StringComparison.OrdinalIgnoreCase) AndAlso value Is GetType(DevExpress.Data.Mask.NumericMaskManager) Then
+                _mask.MaskType = MaskType.Numeric
+            End If
         End Sub
     End Class
 
