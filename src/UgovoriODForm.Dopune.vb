@@ -1,0 +1,37 @@
+' Members of UgovoriODForm that its other pieces use but none declares.
+
+Partial Public Class UgovoriODForm
+
+    ''' <summary>Edit and delete need a row in the grid.</summary>
+    Private Sub ButtonsEnabled()
+        If GView.RowCount = 0 Then
+            btnIzmjeni.Enabled = False
+            btnBrisi.Enabled = False
+        Else
+            btnIzmjeni.Enabled = True
+            btnBrisi.Enabled = True
+        End If
+    End Sub
+
+    ''' <summary>True shows the editor tabs over the grid while a row is entered; False shows the grid again.</summary>
+    Private Sub LockBasicWindow(ByVal ulaz As Boolean)
+        If ulaz Then
+            isLockedWindow = True
+            xTC.Location = GCC.Location
+            GCC.Visible = False
+            xTC.Visible = True
+            btnNovi.Visible = False
+            btnIzmjeni.Visible = False
+            btnBrisi.Visible = False
+        Else
+            isLockedWindow = False
+            GCC.Visible = True
+            xTC.Visible = False
+            btnNovi.Visible = True
+            btnIzmjeni.Visible = True
+            btnBrisi.Visible = True
+            GCC.Focus()
+        End If
+    End Sub
+
+End Class
