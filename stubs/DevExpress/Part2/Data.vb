@@ -22,6 +22,7 @@ Namespace DevExpress.Data
     Public Enum CustomSummaryProcess
         [Start]
         [Calculate]
+        [Finalize]
     End Enum
 
     Public Enum DataController

@@ -10,6 +10,7 @@ Namespace DevExpress.XtraGrid.Columns
         [Like]
         [EndsWith]
         [Between]
+        [Equals]
     End Enum
 
     Public Enum FilterPopupMode

@@ -558,6 +558,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Case AutoFilterCondition.Contains : Return text.IndexOf(filter, StringComparison.CurrentCultureIgnoreCase) >= 0
                 Case AutoFilterCondition.EndsWith : Return text.EndsWith(filter, StringComparison.CurrentCultureIgnoreCase)
                 Case AutoFilterCondition.Like : Return text.IndexOf(filter.Replace("%", ""), StringComparison.CurrentCultureIgnoreCase) >= 0
+                Case AutoFilterCondition.Equals : Return String.Equals(text, filter, StringComparison.CurrentCultureIgnoreCase)
                 Case Else : Return text.StartsWith(filter, StringComparison.CurrentCultureIgnoreCase)
             End Select
         End Function
@@ -1066,6 +1067,9 @@ Namespace DevExpress.XtraGrid.Views.Base
                         e.FieldValue = GetRowCellValue(h, If(col, CObj(field)))
                         RaiseEvent CustomSummaryCalculate(Me, e)
                     Next
+                    e.SummaryProcess = DevExpress.Data.CustomSummaryProcess.Finalize
+                    e.RowHandle = GridControl.InvalidRowHandle
+                    RaiseEvent CustomSummaryCalculate(Me, e)
                     Return e.TotalValue
             End Select
             Return Nothing
