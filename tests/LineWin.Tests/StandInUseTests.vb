@@ -1,6 +1,5 @@
 Imports System.IO
 Imports System.Reflection
-Imports System.Drawing
 Imports System.Windows.Forms
 Imports LineWin
 
@@ -54,17 +53,11 @@ Public Class StandInUseTests
         Application.DoEvents()
     End Sub
 
-    Private Shared Sub Slikaj(ByVal f As Form, ByVal ime As String)
-        f.Refresh() : Application.DoEvents() : Threading.Thread.Sleep(300) : Application.DoEvents()
-        Process.Start("import", "-window root /tmp/" & ime & ".png").WaitForExit()
-    End Sub
-
     <Fact>
     Public Sub AmiDevicesGridShowsTheServersRowsAndFocusesTheClickedOne()
         Using f As New CRMAMIUredjaji
             f.Show()
             Application.DoEvents()
-            Slikaj(f, "ami_grid")
             Assert.Equal(3, f.gvUredjaji.RowCount)
             Klikni(f.GCUredjaji, 1, 0)
             Assert.Equal(1, f.gvUredjaji.FocusedRowHandle)
@@ -83,7 +76,6 @@ Public Class StandInUseTests
             Assert.Equal("0a9b8c", f.txtAndroidID.Text)
             Assert.Equal("Kasa 2", f.txtNaziv.Text)
             f.txtNaziv.Text = "Kasa 2 - šank"
-            Slikaj(f, "ami_edit")
             f.btnSnimi.PerformClick()
             Application.DoEvents()
             Assert.False(f.gcUredjaj.Visible)
@@ -110,9 +102,50 @@ Public Class StandInUseTests
         File.Delete(fajl & ".pdf")
         Dim pt As New DevExpress.XtraReports.UI.ReportPrintTool(r, False)
         pt.ShowRibbonPreview()
-        Slikaj(pt.PreviewRibbonForm, "plocice_preview")
         Assert.True(pt.PreviewRibbonForm.Visible)
         pt.PreviewRibbonForm.Close()
+    End Sub
+
+    <Fact(Skip:="ImportSifrarnikaExcel is out of the build until Delegates.vb (KnjizenjeDelegat) and modPomocneFunkcije.7.vb (Sviraj) come in with the program's knot")>
+    Public Sub ExcelImportHandsTheSelectedRowsToItsCaller()
+        ' A workbook as an office program writes it (ClosedXML, which the stand-in also reads with).
+        Dim xlsx = Path.Combine(Path.GetTempPath(), "sifre" & Guid.NewGuid().ToString("N") & ".xlsx")
+        Dim wb As Object = Activator.CreateInstance(Assembly.Load("ClosedXML").GetType("ClosedXML.Excel.XLWorkbook", True))
+        Dim ws As Object = wb.Worksheets.Add("Sifre")
+        Dim redovi = {New Object() {"SIFRA", "NAZIV", "CIJENA"}, New Object() {"A-100", "Vijak M6", 0.35}, New Object() {"A-101", "Matica M6", 0.12}}
+        For r = 0 To 2
+            For c = 0 To 2
+                ws.Cell(r + 1, c + 1).SetValue(redovi(r)(c))
+            Next
+        Next
+        wb.SaveAs(xlsx)
+        wb.Dispose()
+
+        ' ImportSifrarnikaExcel waits for Delegates.vb and modPomocneFunkcije.7.vb (the program's knot); it is reached by name.
+        Dim asm = GetType(ZingPOSQRReport).Assembly
+        Dim f As Object = Activator.CreateInstance(asm.GetType("LineWin.ImportSifrarnikaExcel", True))
+        Dim primljeno As DataTable = Nothing
+        Dim primi As Action(Of DataTable) = Sub(t) primljeno = t
+        f.CallBackExcel = [Delegate].CreateDelegate(asm.GetType("LineWin.KnjizenjeDelegat", True), primi.Target, primi.Method)
+        f.Show()
+        Application.DoEvents()
+        Dim excel As Object = f.GetType().GetProperty("ExcelKontrola", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)
+        excel.LoadDocument(xlsx)
+        Application.DoEvents()
+        ' The person extends the selection from A1 to C3 with Shift and the arrow keys, and clicks the save button.
+        Dim grid = CType(CType(excel, Control).Controls.OfType(Of DataGridView)().First(), DataGridView)
+        For Each k In {Keys.Right, Keys.Right, Keys.Down, Keys.Down}
+            GetType(DataGridView).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {New KeyEventArgs(k Or Keys.Shift)})
+        Next
+        f.GetType().GetProperty("btnSnimi", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f).PerformClick()
+        f.Close()
+        File.Delete(xlsx)
+
+        Assert.Equal("ExportPodataka", primljeno.TableName)
+        Assert.Equal({"SIFRA", "NAZIV", "CIJENA"}, primljeno.Columns.Cast(Of DataColumn)().Select(Function(c) c.ColumnName).ToArray())
+        Assert.Equal(2, primljeno.Rows.Count)
+        Assert.Equal("Matica M6", primljeno.Rows(1)("NAZIV"))
+        Assert.Equal(0.12, CDbl(primljeno.Rows(1)("CIJENA")))
     End Sub
 
 End Class

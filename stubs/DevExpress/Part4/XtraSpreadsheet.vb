@@ -236,6 +236,14 @@ Namespace DevExpress.XtraSpreadsheet
             syncing = True
             Try
                 shownSheet.Selection = New CellRange(shownSheet, top, left, bottom - top + 1, right - left + 1)
+                ' the grid marks the whole rectangle that the sheet took (a Shift+arrow walk marks only the cells passed)
+                If (bottom - top + 1) * (right - left + 1) <= 5000 Then
+                    For r As Integer = top To bottom
+                        For c As Integer = left To right
+                            If Not grid(c, r).Selected Then grid(c, r).Selected = True
+                        Next
+                    Next
+                End If
             Finally
                 syncing = False
             End Try
