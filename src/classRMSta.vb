@@ -3,7 +3,7 @@
 ''' names as the CloudRM3/CloudRM7 data contract classRMSta, P = stored column, F = looked-up
 ''' text), loaded by id, copied into grid and cache rows, and deleted through CloudRM.
 ''' </summary>
-Public Class classRMSta
+Partial Public Class classRMSta
     Implements IDisposable
 
     Public Property P01_RMS_ID As Integer
