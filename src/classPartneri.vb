@@ -7,7 +7,7 @@ Imports System.Threading
 ''' and one partner read from the cache (New classPartneri(sifra)). P_TIP is "254" for a legal
 ''' entity, "255" for a natural person and "256" for an employee.
 ''' </summary>
-Public Class classPartneri
+Partial Public Class classPartneri
     Implements IDisposable
 
     Public Shared cachePartneri As New DataTable, cachePartneri_Constructed As Boolean = False, cachePartneri_Datum As Date, cachePartneri_Tip As Integer = 0, cachePartneri_Nacin As Int16 = 0

@@ -234,4 +234,40 @@ Partial Public Class classRMSta
         Return rezultat
     End Function
 
+    ''' <summary>
+    ''' Lines of an inventory (VS is the warehouse kind). The service sends them as bytes, zipped
+    ''' when IsZip says so, read as in the other byte-answer loads.
+    ''' </summary>
+    Friend Shared Function PopulateGridStaInventure(ByVal ZagID As Integer, ByVal VS As Byte) As DataTable
+        Return CitajTablicu(New CloudRMServisi2.CloudRMServisi2Client, "CloudRMServisi2", Function(c, m)
+                                                                                           Dim IsZip As Boolean = False
+                                                                                           Dim b As Byte() = CType(c, CloudRMServisi2.CloudRMServisi2Client).PopulateGridInventureStaByte(gFirmaGUID, ZagID, VS, IsZip, m)
+                                                                                           PrikaziPoruku(m)
+                                                                                           Return IzBajtova(b, IsZip)
+                                                                                       End Function, "PopulateGridStaInventure")
+    End Function
+
+    ''' <summary>Lines of a price change; the callers give no warehouse kind, so VS 0 is sent.</summary>
+    Friend Shared Function PopulateGridStaNivelacije(ByVal ZagID As Integer) As DataTable
+        Return CitajTablicu(New CloudRMServisi2.CloudRMServisi2Client, "CloudRMServisi2", Function(c, m)
+                                                                                           Dim IsZip As Boolean = False
+                                                                                           Dim b As Byte() = CType(c, CloudRMServisi2.CloudRMServisi2Client).PopulateGridNivelacijeStaByte(gFirmaGUID, ZagID, 0, IsZip, m)
+                                                                                           PrikaziPoruku(m)
+                                                                                           Return IzBajtova(b, IsZip)
+                                                                                       End Function, "PopulateGridStaNivelacije")
+    End Function
+
+    Private Shared Function IzBajtova(ByVal b As Byte(), ByVal IsZip As Boolean) As DataSet
+        Dim ds As New DataSet("Stavke")
+        If b Is Nothing Then Return ds
+        Dim memStr As New System.IO.MemoryStream(b)
+        If IsZip Then
+            ds = UnZip_MS_HDD(memStr)
+        Else
+            ds.ReadXml(memStr)
+        End If
+        memStr.Dispose()
+        Return ds
+    End Function
+
 End Class
