@@ -236,7 +236,7 @@ Partial Public Class classRMSta
 
     ''' <summary>
     ''' Lines of an inventory (VS is the warehouse kind). The service sends them as bytes, zipped
-    ''' when IsZip says so, read as in the other byte-answer loads.
+    ''' when IsZip says so.
     ''' </summary>
     Friend Shared Function PopulateGridStaInventure(ByVal ZagID As Integer, ByVal VS As Byte) As DataTable
         Return CitajTablicu(New CloudRMServisi2.CloudRMServisi2Client, "CloudRMServisi2", Function(c, m)
@@ -262,7 +262,10 @@ Partial Public Class classRMSta
         If b Is Nothing Then Return ds
         Dim memStr As New System.IO.MemoryStream(b)
         If IsZip Then
-            ds = UnZip_MS_HDD(memStr)
+            ' The zip holds the DataSet's XML; it is read from the first entry without a temp file.
+            Dim zip As New ICSharpCode.SharpZipLib.Zip.ZipInputStream(memStr)
+            If zip.GetNextEntry() IsNot Nothing Then ds.ReadXml(zip)
+            zip.Dispose()
         Else
             ds.ReadXml(memStr)
         End If
