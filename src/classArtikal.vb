@@ -14,7 +14,8 @@ Partial Public Class classArtikal
     Public Shared cacheArtikalBarkodovi As New DataTable, cacheArtikalBarkodovi_Constructed As Boolean = False, cacheArtikalBarkodovi_Datum As Date, cacheArtikalBarkodovi_Tip As Integer = 0, cacheArtikalBarkodovi_Nacin As Int16 = 0
 
     Private myRow As DataRow
-    Private myBarKodovi As List(Of classArtikalBarkodovi)
+    Private myBarKodovi As colArtikalBarKodovi
+    Private myPakovanje As Decimal? = Nothing
 
     Private _clientApp As Windows.Forms.Form
     Private _imeForme As String
@@ -164,27 +165,100 @@ Partial Public Class classArtikal
             Return Broj("ART_ZAPREMINA")
         End Get
     End Property
-    Public ReadOnly Property Pakovanje() As Decimal
+    ''' <summary>ART_PAKOVANJE; a value set by the caller (RMNarudzbeDOB treats 0 as 1) is kept in this instance only.</summary>
+    Public Property Pakovanje() As Decimal
         Get
+            If myPakovanje.HasValue Then Return myPakovanje.Value
             Return Broj("ART_PAKOVANJE")
         End Get
+        Set(ByVal value As Decimal)
+            myPakovanje = value
+        End Set
     End Property
-    ''' <summary>The article's barcodes from cacheArtikalBarkodovi, read once.</summary>
-    Public ReadOnly Property BarKodovi() As List(Of classArtikalBarkodovi)
+    ''' <summary>
+    ''' The article's barcodes (colArtikalBarKodovi fills itself from cacheArtikalBarkodovi), read
+    ''' once; the barcode screens hand back the edited collection through the setter.
+    ''' </summary>
+    Public Property BarKodovi() As colArtikalBarKodovi
         Get
             If myBarKodovi Is Nothing Then
-                myBarKodovi = New List(Of classArtikalBarkodovi)
-                If myRow IsNot Nothing AndAlso cacheArtikalBarkodovi IsNot Nothing Then
-                    For Each b As DataRow In cacheArtikalBarkodovi.Select("ART_SIFRA='" & Replace(Sifra, "'", "''") & "'")
-                        Dim bk As New classArtikalBarkodovi
-                        bk.ArtSifra = Sifra
-                        bk.BarKod = NullToPrazno(b("ART_BARKOD"))
-                        If b.Table.Columns.Contains("ART_MULTIPLIKATOR") Then bk.Multiplikator = CShort(NullToNula(b("ART_MULTIPLIKATOR")))
-                        myBarKodovi.Add(bk)
-                    Next
+                If myRow IsNot Nothing Then
+                    myBarKodovi = New colArtikalBarKodovi(Sifra)
+                Else
+                    myBarKodovi = New colArtikalBarKodovi
                 End If
             End If
             Return myBarKodovi
+        End Get
+        Set(ByVal value As colArtikalBarKodovi)
+            myBarKodovi = value
+        End Set
+    End Property
+
+    ' Further fields of the row (the ART_ columns ArtikliForm writes when it saves an article).
+    Public ReadOnly Property HTMLOpis() As String
+        Get
+            Return Tekst("ART_HTMLOPIS")
+        End Get
+    End Property
+    Public ReadOnly Property Garancija() As String
+        Get
+            Return Tekst("ART_GARANCIJA")
+        End Get
+    End Property
+    Public ReadOnly Property Trosarina() As Decimal
+        Get
+            Return Broj("ART_TROSARINA")
+        End Get
+    End Property
+    Public ReadOnly Property KaloPosto() As Decimal
+        Get
+            Return Broj("ART_KALOPOSTO")
+        End Get
+    End Property
+    Public ReadOnly Property Vrsta() As Integer
+        Get
+            Return CInt(Broj("ART_VRSTA"))
+        End Get
+    End Property
+    Public ReadOnly Property Aktivno() As Boolean
+        Get
+            Return BitUBoolean(Polje("ART_AKTIVNO"))
+        End Get
+    End Property
+    Public ReadOnly Property DatumPrijave() As Object
+        Get
+            Return NullToDatumPrazan(Polje("ART_DATUMPRIJAVE"))
+        End Get
+    End Property
+    Public ReadOnly Property UslugePrihod() As String
+        Get
+            Return Tekst("ART_USLUGEPRIHOD")
+        End Get
+    End Property
+    Public ReadOnly Property Instrukcije() As String
+        Get
+            Return Tekst("ART_INSTRUKCIJE")
+        End Get
+    End Property
+    Public ReadOnly Property FZO() As String
+        Get
+            Return Tekst("ART_FZO")
+        End Get
+    End Property
+    Public ReadOnly Property TekDok() As String
+        Get
+            Return Tekst("ART_TEKDOK")
+        End Get
+    End Property
+    Public ReadOnly Property GrupaUslugeReal() As Integer
+        Get
+            Return CInt(Broj("ART_GRUPAUSLUGEREAL"))
+        End Get
+    End Property
+    Public ReadOnly Property VrstaUslugeReal() As Integer
+        Get
+            Return CInt(Broj("ART_VRSTAUSLUGEREAL"))
         End Get
     End Property
 
