@@ -306,4 +306,88 @@ Partial Public Class classGKDnevni
         End Try
     End Function
 
+#Region "Preknjizavanje"
+    ' Rules that move journal amounts from one account to another (PRE_SAKONTA to PRE_NAKONTO).
+    Private Delegate Sub PreknjizavanjeSnimiEnd(ByVal stariID As Integer, ByVal NoviID As Integer, ByVal Poruka As String)
+    Private _PreForm As GKPreknjizavanje
+    Private _PreIsNew As Boolean
+    Private _PreID As Integer
+    Private _PreRow As DataRow
+
+    ''' <summary>For Preknjizavanje_Snimi on a thread: the form, whether the rule is new, its id and grid row.</summary>
+    Public Sub New(ByVal ClientApp As GKPreknjizavanje, ByVal isNew As Boolean, ByVal ID As Integer, ByVal dRow As DataRow)
+        _PreForm = ClientApp
+        _PreIsNew = isNew
+        _PreID = ID
+        _PreRow = dRow
+    End Sub
+
+    ''' <summary>The rules; Filter 1 only the active ones, 0 all. Keyed on PRE_ID for the form's Rows.Find.</summary>
+    Friend Shared Function Preknjizavanje_PopulateGrid(ByVal Filter As Short) As DataTable
+        Dim dt As New DataTable
+        Dim client As CloudGK.CloudGKClient = GK()
+        Try
+            Dim sMessage As String = ""
+            dt = PrvaTablica(client.Preknjizavanje_PopulateGrid(gFirmaGUID, Filter, sMessage))
+            client.Close()
+            If Not String.IsNullOrWhiteSpace(sMessage) Then ErrorMessage(sMessage)
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classGKDnevni-Preknjizavanje_PopulateGrid", ex.ToString)
+        End Try
+        If dt.Columns.Contains("PRE_ID") Then dt.PrimaryKey = New DataColumn() {dt.Columns("PRE_ID")}
+        Return dt
+    End Function
+
+    ''' <summary>
+    ''' Saves the rule's row on the service (run on a thread) and hands the old id, the stored id
+    ''' and any error text to the form's SnimiEnd on the form's thread.
+    ''' </summary>
+    Friend Sub Preknjizavanje_Snimi()
+        Dim NoviID As Integer = 0
+        Dim Poruka As String = ""
+        Dim ds As New DataSet("Preknjizavanje")
+        Dim dt As DataTable = _PreRow.Table.Clone
+        dt.ImportRow(_PreRow)
+        ds.Tables.Add(dt)
+        Dim client As CloudGK.CloudGKClient = GK()
+        Try
+            NoviID = client.Preknjizavanje_Snimi(gFirmaGUID, ds, _PreIsNew)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Poruka = ex.Message
+        End Try
+        ds.Dispose()
+        _PreForm.Invoke(New PreknjizavanjeSnimiEnd(AddressOf _PreForm.SnimiEnd), New Object() {_PreID, NoviID, Poruka})
+    End Sub
+
+    ''' <summary>Deletes a rule; True when the service deleted it.</summary>
+    Friend Shared Function Preknjizavanje_Brisi(ByVal ID As Integer) As Boolean
+        Dim client As CloudGK.CloudGKClient = GK()
+        Try
+            Preknjizavanje_Brisi = client.Preknjizavanje_Brisi(gFirmaGUID, ID)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classGKDnevni-Preknjizavanje_Brisi", ex.ToString)
+            Preknjizavanje_Brisi = False
+        End Try
+    End Function
+
+    ''' <summary>Runs the transfer by the active rules; the service's message is shown.</summary>
+    Friend Shared Sub Preknjizavanje_Preknjizi()
+        Dim Poruka As String = ""
+        Dim client As CloudGK.CloudGKClient = GK()
+        Try
+            Poruka = client.Preknjizavanje_Preknjizi_SaPorukom(gFirmaGUID)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classGKDnevni-Preknjizavanje_Preknjizi", ex.ToString)
+        End Try
+        If Not String.IsNullOrWhiteSpace(Poruka) Then InfoMessage(Poruka)
+    End Sub
+#End Region
+
 End Class
