@@ -26,6 +26,15 @@ Public Class classPlateZAG
     Public Property P17PLZ_ENTITET As Short
     Public Property P19PLZ_DATUMISPLATE As Date
     Public Property P20PLZ_VrstaIsplate As Short
+    ' Shown by ObracunPlataForm beside the rates above; their names lack the column's leading P
+    ' (P18LZ_DJER_POSTO is PLZ_DJER_POSTO), and the second communal amount is PLZ_KOM_IZNOS2.
+    Public Property P18LZ_DJER_POSTO As Decimal
+    Public Property P29LZ_INVAL_IZNOS As Decimal
+    Public Property P30LZ_KOM_IZNOS As Decimal
+    Public Property P31LZ_KOM_IZNOS As Decimal
+    Public Property P32LZ_DOBIT As Decimal
+    Public Property P33LZ_TURISTICKE As Decimal
+    Public Property P34LZ_SUME As Decimal
 
     Public Sub New()
     End Sub
@@ -46,6 +55,8 @@ Public Class classPlateZAG
                 Dim r As DataRow = xDS.Tables(0).Rows(0)
                 For Each p As System.Reflection.PropertyInfo In Me.GetType().GetProperties()
                     Dim kolona As String = p.Name.Substring(3)
+                    If kolona.StartsWith("LZ_") Then kolona = "P" & kolona
+                    If p.Name = "P31LZ_KOM_IZNOS" Then kolona = "PLZ_KOM_IZNOS2"
                     If Not r.Table.Columns.Contains(kolona) OrElse IsDBNull(r(kolona)) Then Continue For
                     p.SetValue(Me, Convert.ChangeType(r(kolona), p.PropertyType), Nothing)
                 Next
