@@ -7,4 +7,130 @@ Partial Public Class RMNarudzbeKupacaForm
     ''' <summary>The combo loading run through BeginInvoke (PopulateComboBoxova).</summary>
     Private Delegate Sub ComboDelegat()
 
+    ''' <summary>
+    ''' Fills the line editors for an item from its card (myArtikalStruktura), the discount policy and
+    ''' the partner's tender lines (dtTenderi), as FaktureForm does; only with bKompletIzmjene.
+    ''' </summary>
+    Private Sub PostaviStvariZaArtikal(ByVal Sifra As String, ByVal bKompletIzmjene As Boolean)
+        Dim popust As classPolitike.classPopust
+        Dim bUgovorneCijene As Boolean = False
+        Dim iTender As Integer = -1
+
+        If dtTenderi.Rows.Count > 0 Then
+            For iTender = 0 To (dtTenderi.Rows.Count - 1)
+                If CStr(dtTenderi.Rows(iTender)("UGS_SIFRA")).ToLower = Sifra.ToLower Then
+                    bUgovorneCijene = True
+                    Exit For
+                End If
+            Next
+        End If
+
+        If bKompletIzmjene = True Then
+            Me.txtDodatniOpis.EditValue = myArtikalStruktura.DodatniOpisStavke
+            _NC = FMDec(myArtikalStruktura.NC, gNC)
+            Me.txtTarifa.Text = myArtikalStruktura.Tarifa
+            Me.txtPorezPos.EditValue = myArtikalStruktura.PorezPos
+            Dim datum As Date
+            datum = CStr(FMDT(CDate(Me.GVZag.GetFocusedRowCellValue(Me.colRMZ_DATDOK)), DateFormat.ShortDate)) & " " & Hour(Now) & ":" & Minute(Now) & ":" & Second(Now)
+            popust = New classPolitike.classPopust(Me.GVZag.GetFocusedRowCellValue(Me.colRMZ_PARTNER), Sifra, datum, NullToPrazno(Me.GVZag.GetFocusedRowCellValue(Me.colP_TIPPARTNERA)), myArtikalStruktura.Proizvodjac, myArtikalStruktura.Marka, myArtikalStruktura.GrupaID.ToString, myArtikalStruktura.Rang, 0, _vrstaSkladista, _Konto, myArtikalStruktura.NC, myArtikalStruktura.VPC, myArtikalStruktura.MPC)
+
+            Me.txtPopustOpis.EditValue = popust.NazivDisplay
+            Me.txtPopustOpis.Tag = popust.NazivBaza
+            Me.txtPopustracunica.Text = popust.PopustDisplay
+            Me.txtPopustracunica.Tag = popust.PopustBaza
+            Me.cePopustPos.EditValue = FMDec(popust.PopustUkupno, 2)
+            popust.Dispose()
+
+            If bUgovorneCijene Then
+                Me.ceVPC.EditValue = FMDec(CDec(dtTenderi.Rows(iTender).Item("UGS_UGOVORENAVPC")), gZ)
+                Me.ceMPC.EditValue = FMDec(CDec(dtTenderi.Rows(iTender).Item("UGS_UGOVORENAMPC")), 2)
+                If dtTenderi.Rows(iTender).Item("UGS_TIPPOPUSTA") = 0 Then
+                    Me.cePopustPos.EditValue = FMDec(CDec(dtTenderi.Rows(iTender).Item("UGS_POPUSTPOS_IZNOS")), 2)
+                    Me.cePopust.EditValue = FMDec((FMDec(CDec(dtTenderi.Rows(iTender).Item("UGS_UGOVORENAVPC")), gZ) * FMDec(CDec(dtTenderi.Rows(iTender).Item("UGS_POPUSTPOS_IZNOS")), gZ)) / 100, gZ)
+                ElseIf dtTenderi.Rows(iTender).Item("UGS_TIPPOPUSTA") = 1 Then
+                    If FMDec(CDec(dtTenderi.Rows(iTender).Item("UGS_UGOVORENAMPC")), gZ) = 0 Then
+                        Me.cePopustPos.EditValue = FMDec(0, gZ)
+                        Me.cePopust.EditValue = FMDec(0, gZ)
+                    Else
+                        Me.cePopustPos.EditValue = FMDec((FMDec(CDec(dtTenderi.Rows(iTender).Item("UGS_POPUSTPOS_IZNOS")), gZ) / FMDec(CDec(dtTenderi.Rows(iTender).Item("UGS_UGOVORENAMPC")), gZ) * 100), 2)
+                        Me.cePopust.EditValue = FMDec(CDec(dtTenderi.Rows(iTender).Item("UGS_POPUSTPOS_IZNOS")), gZ)
+                    End If
+                End If
+                Me.txtPopustOpis.Text = "Tender"
+                Me.txtPopustracunica.Text = CStr(Me.cePopustPos.EditValue)
+            Else
+                Me.ceVPC.EditValue = myArtikalStruktura.VPC
+                Me.ceMPC.EditValue = FMDec(myArtikalStruktura.MPC, 2)
+                If CDec(Me.ceMPC.EditValue) < 0 Then
+                    Me.ceMPC.EditValue = FMDec(0, 2)
+                End If
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Recalculates the line from the edited control (sender) through classRMSta.PreracunFaktSta,
+    ''' as FaktureForm does; the order keeps NC and margin in _NC, _Marza and _MarzaPos.
+    ''' </summary>
+    Private Sub PreracunStavki(ByVal sender As Object)
+        With clSta
+            .P03_RMS_SIFRA = CStr(Me.txtSifra.EditValue)
+            .P05_RMS_IZLAZ = CDec(Me.ceKolicina.EditValue)
+            .P09_RMS_NC = _NC
+            .F10_RMS_MARZAPOS = _MarzaPos
+            .P10_RMS_MARZA = _Marza
+            .P11_RMS_VPC = CDec(Me.ceVPC.EditValue)
+            .P12_RMS_MPC = CDec(Me.ceMPC.EditValue)
+            .P13_RMS_POPUSTPOS = CDec(Me.cePopustPos.EditValue)
+            .P14_RMS_POPUSTV = CDec(Me.cePopust.EditValue)
+            .P18_RMS_POREZPOS = CDec(NullToNesto(Me.txtPorezPos.EditValue, "17"))
+
+            Dim tmpIzlaznaCijenaVPC As Decimal = 0
+            Dim tmpIzlaznaCijenaMPC As Decimal = 0
+            If sender.name = "ceVPCPopust" Then
+                tmpIzlaznaCijenaVPC = Me.ceVPCPopust.EditValue
+            End If
+
+            .PreracunFaktSta(sender.Name, _vrstaSkladista, tmpIzlaznaCijenaVPC, tmpIzlaznaCijenaMPC)
+
+            _MarzaPos = .F10_RMS_MARZAPOS
+            _Marza = .P10_RMS_MARZA
+            Me.ceVPC.EditValue = .P11_RMS_VPC
+            Me.ceVPCPopust.EditValue = tmpIzlaznaCijenaVPC
+            Me.ceMPC.EditValue = .P12_RMS_MPC
+            Me.ceMPCPopust.EditValue = tmpIzlaznaCijenaMPC
+            Me.cePopustPos.EditValue = .P13_RMS_POPUSTPOS
+            Me.cePopust.EditValue = .P14_RMS_POPUSTV
+            Me.txtPorez.EditValue = FMDec(.P19_RMS_POREZ, 2)
+            Me.txtPorez.Tag = FormatNumber(.P19_RMS_POREZ, 10)
+            Me.txtPorez.Properties.AccessibleDescription = FormatNumber(.P28_RMS_IZLAZPOREZV, 2)
+            Me.ceIznosBez.EditValue = .P27_RMS_IZLAZVPV
+            Me.ceIznosSa.EditValue = .P29_RMS_IZLAZMPV
+        End With
+    End Sub
+
+    ''' <summary>Stock of the item per warehouse into GCSkladista, read on a thread as PrijenosniceForm does.</summary>
+    Private Sub PopulateStanjaArtiklaPoSkladistima(ByVal ZaSifru As String)
+        If gOnlineOffLine = 1 Then
+            If myArtikalStruktura.Vrsta = "347" Then
+                GCSkladista.DataSource = Nothing
+                Exit Sub
+            End If
+            Dim sta As New classRMSta(Me, "StanjaPoSkladistima", Name)
+            stanjeArtiklaThread = New System.Threading.Thread(Sub() sta.GetStanjaPoSkladistima(ZaSifru))
+            stanjeArtiklaThread.IsBackground = True
+            stanjeArtiklaThread.Name = "StanjeArtikla"
+            stanjeArtiklaThread.Start()
+        End If
+    End Sub
+
+    ''' <summary>Sets the grid's source, so it has to run on the UI thread.</summary>
+    Friend Sub PopulateStanjaArtiklaCallBack(ByVal xDT As DataTable, ByVal msg As String)
+        If Not String.IsNullOrEmpty(msg) Then
+            WarningMessage(msg)
+            Exit Sub
+        End If
+        GCSkladista.DataSource = xDT
+    End Sub
+
 End Class
