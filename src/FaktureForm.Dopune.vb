@@ -234,4 +234,31 @@ Partial Public Class FaktureForm
         txtSifra.Text = Sifra
     End Sub
 
+    ''' <summary>Prices carry tax only for a partner of the company's own country (or no partner), as in FaktureSchedule.</summary>
+    Private Sub PoreskiTretmanNaFakturi(ByVal zaPartnera As String)
+        If Not String.IsNullOrEmpty(zaPartnera) Then
+            Dim cPartner As New classPartneri(zaPartnera)
+            If cPartner.DrzavaPartnera <> GetFirma.DrzavaID Then
+                bPoreskiTretmanSaPorezom = False
+            Else
+                bPoreskiTretmanSaPorezom = True
+            End If
+        Else
+            bPoreskiTretmanSaPorezom = True
+        End If
+    End Sub
+
+    ''' <summary>False when FEFO mode 3 is on and the five-character item has a shelf life, as in PrijenosniceForm.</summary>
+    Private Function DaLiTrebaProvjeraKolicineFEFO3(ByVal Sifra As String) As Boolean
+        Dim IspravnaKolicina As Boolean = True
+        If GetFirma.PracenjeFEFO <> 3 Then Return True
+        If Sifra.Length <> 5 Then Return True
+        Dim NoviArtikal = New classArtikal(Sifra)
+        If NoviArtikal.DaniTrajanja > 0 Then
+            IspravnaKolicina = False
+        End If
+        NoviArtikal.Dispose()
+        Return IspravnaKolicina
+    End Function
+
 End Class
