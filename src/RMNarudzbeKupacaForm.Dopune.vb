@@ -133,4 +133,29 @@ Partial Public Class RMNarudzbeKupacaForm
         GCSkladista.DataSource = xDT
     End Sub
 
+    ''' <summary>
+    ''' Loads the suppliers' price lists once ("%" = all) on a thread, as NarudzbeDobavForm and
+    ''' EvidencijaSerBrForm do; the table comes back through PopulateGridCjenovnikaDobavljacaCallback.
+    ''' </summary>
+    Private Sub PopulateGridCjenovnikaDobavljaca(ByVal SamoZaDobavljaca As String)
+        If puniCjenovnikDobavljacaDT Is Nothing Then
+            ProgresStanjaCjen.Visible = True
+            SetHourGlass(True)
+            Dim tmp As New classCjenovnik(Me, "CjenovnikDobavljaca", Me.Name, 0)
+            dobavGridThred = New Threading.Thread(Sub() tmp.PopulateGridCjenDobav(SamoZaDobavljaca))
+            dobavGridThred.IsBackground = True
+            dobavGridThred.Name = "CjenovnikDobavljaca"
+            dobavGridThred.Start()
+        End If
+    End Sub
+
+    Friend Sub PopulateGridCjenovnikaDobavljacaCallback(ByVal myDT As DataTable, ByVal sMsg As String)
+        If puniCjenovnikDobavljacaDT Is Nothing AndAlso sMsg = "%" Then
+            puniCjenovnikDobavljacaDT = myDT
+            puniCjenovnikDobavljacaDT.PrimaryKey = New DataColumn() {puniCjenovnikDobavljacaDT.Columns("CD_ID")}
+        End If
+        ProgresStanjaCjen.Visible = False
+        SetHourGlass(False)
+    End Sub
+
 End Class
