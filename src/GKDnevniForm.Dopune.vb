@@ -88,4 +88,27 @@ Partial Public Class GKDnevniForm
         fGKSingle.Show()
     End Sub
 
+    ''' <summary>
+    ''' The services of the journal: 0 creating a posting scheme, 1 closing entries, 2 reposting,
+    ''' 3 importing bank statements; each opens its own screen beside this one.
+    ''' </summary>
+    Private Sub Servisi(ByVal Vrsta As Short)
+        Select Case Vrsta
+            Case 0
+                Dim fShema As New GKSchemeKnjizenjaForm
+                fShema.MdiParent = Me.MdiParent
+                fShema.Show()
+            Case 1
+                ' The closing-entries screen is not known (no screen of that name in the tree).
+            Case 2
+                Dim fPreknjizavanje As New GKPreknjizavanje
+                fPreknjizavanje.MdiParent = Me.MdiParent
+                fPreknjizavanje.Show()
+            Case 3
+                Dim fImport As New GKImportIzvoda
+                fImport.MdiParent = Me.MdiParent
+                fImport.Show()
+        End Select
+    End Sub
+
 End Class
