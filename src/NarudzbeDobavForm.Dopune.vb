@@ -25,4 +25,16 @@ Partial Public Class NarudzbeDobavForm
         GVSta.FocusedRowHandle = aktivniRed
     End Sub
 
+    ''' <summary>Shows the item's bar codes (ART_BARKOD, ART_BARKODOPIS) from the bar-code cache in GCBar.</summary>
+    Private Sub PrikaziBarkodoveArtikla(ByVal Sifra As String)
+        GCBar.DataSource = Nothing
+        If classArtikal.cacheArtikalBarkodovi Is Nothing OrElse classArtikal.cacheArtikalBarkodovi.Rows.Count = 0 Then Exit Sub
+        Dim redovi = From bar In classArtikal.cacheArtikalBarkodovi
+                     Where CStr(bar("ART_SIFRA")) = CStr(Sifra)
+                     Select bar
+        If redovi.Any() Then
+            GCBar.DataSource = redovi.CopyToDataTable()
+        End If
+    End Sub
+
 End Class
