@@ -64,4 +64,9 @@ Partial Public Class POSForm
         myKupac.TipPartnera = ""
     End Sub
 
+    ''' <summary>Binds an empty receipt to the grid: the columns of tblRMSta without its rows, as POSFormV3 does.</summary>
+    Private Sub BindOsnovniGrid()
+        GCC.DataSource = classRMOffLine.cachoRM.Tables("tblRMSta").Clone()
+    End Sub
+
 End Class

@@ -9,4 +9,9 @@ Partial Public Class TouchPOSForm
         mojPuniEkran = PuniEkran
     End Sub
 
+    ''' <summary>Binds an empty bill to the grid: the columns of tblRMSta without its rows, as POSFormV3 does.</summary>
+    Private Sub BindGridRacuna()
+        GCRacun.DataSource = classRMOffLine.cachoRM.Tables("tblRMSta").Clone()
+    End Sub
+
 End Class
