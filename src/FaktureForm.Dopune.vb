@@ -261,4 +261,42 @@ Partial Public Class FaktureForm
         Return IspravnaKolicina
     End Function
 
+    ''' <summary>Refreshes the lines of the focused invoice after a service (FaktureServisiForm), as FaktureSchedule does.</summary>
+    Private Sub PopulateCallBackPuniSTA(ByVal dummy As Integer)
+        PopulateGridStavke(GVZag.GetFocusedRowCellValue(colRMZ_ID))
+    End Sub
+
+    ''' <summary>The delivery methods, starting on the first, as FaktureSchedule does.</summary>
+    Private Sub PopulateCboNacinIsporuke()
+        Dim myIsporukaNacin() As String = Get_nizIsporukeNacin()
+        For Each s In myIsporukaNacin
+            cboNacinIsporuke.Properties.Items.Add(s)
+        Next
+        cboNacinIsporuke.SelectedIndex = 0
+    End Sub
+
+    ''' <summary>The delivery statuses (nizIsporukeStatus, which must be filled first), starting on the first, as FaktureSchedule does.</summary>
+    Private Sub PopulateCboStatusIsporuke()
+        For Each s In nizIsporukeStatus
+            cboStatusIsporuke.Properties.Items.Add(s)
+        Next
+        cboStatusIsporuke.SelectedIndex = 0
+    End Sub
+
+    ''' <summary>Opens the expiry-date movements of the focused line's item, as PrijenosniceForm does.</summary>
+    Private Sub KretanjeRokova()
+        Dim Sifra As String = ""
+        Try
+            Sifra = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
+        Catch ex As Exception
+            Sifra = ""
+        End Try
+
+        Dim frm As New KnjigaRokovaKretanje() With {
+            .mySifra = Sifra,
+            .Owner = Me}
+
+        frm.Show()
+    End Sub
+
 End Class
