@@ -299,4 +299,12 @@ Partial Public Class FaktureForm
         frm.Show()
     End Sub
 
+    ''' <summary>The kinds of item info (nizComboInfoFakt, which must be filled first), starting on the second, as KalkulacijeForm does.</summary>
+    Private Sub PopulateComboInfoArtikla()
+        For Each c As String In nizComboInfoFakt
+            comboInfoArtikla.Properties.Items.Add(c)
+        Next
+        comboInfoArtikla.SelectedIndex = 1
+    End Sub
+
 End Class

@@ -158,4 +158,11 @@ Partial Public Class RMNarudzbeKupacaForm
         SetHourGlass(False)
     End Sub
 
+    ''' <summary>The order statuses (nizStatusa) into cboStatus.</summary>
+    Private Sub PopulateCboStatusi()
+        For Each st As String In nizStatusa
+            cboStatus.Properties.Items.Add(st)
+        Next
+    End Sub
+
 End Class
