@@ -234,4 +234,77 @@ Partial Public Class FaktureForm
         txtSifra.Text = Sifra
     End Sub
 
+    ''' <summary>Prices carry tax only for a partner of the company's own country (or no partner), as in FaktureSchedule.</summary>
+    Private Sub PoreskiTretmanNaFakturi(ByVal zaPartnera As String)
+        If Not String.IsNullOrEmpty(zaPartnera) Then
+            Dim cPartner As New classPartneri(zaPartnera)
+            If cPartner.DrzavaPartnera <> GetFirma.DrzavaID Then
+                bPoreskiTretmanSaPorezom = False
+            Else
+                bPoreskiTretmanSaPorezom = True
+            End If
+        Else
+            bPoreskiTretmanSaPorezom = True
+        End If
+    End Sub
+
+    ''' <summary>False when FEFO mode 3 is on and the five-character item has a shelf life, as in PrijenosniceForm.</summary>
+    Private Function DaLiTrebaProvjeraKolicineFEFO3(ByVal Sifra As String) As Boolean
+        Dim IspravnaKolicina As Boolean = True
+        If GetFirma.PracenjeFEFO <> 3 Then Return True
+        If Sifra.Length <> 5 Then Return True
+        Dim NoviArtikal = New classArtikal(Sifra)
+        If NoviArtikal.DaniTrajanja > 0 Then
+            IspravnaKolicina = False
+        End If
+        NoviArtikal.Dispose()
+        Return IspravnaKolicina
+    End Function
+
+    ''' <summary>Refreshes the lines of the focused invoice after a service (FaktureServisiForm), as FaktureSchedule does.</summary>
+    Private Sub PopulateCallBackPuniSTA(ByVal dummy As Integer)
+        PopulateGridStavke(GVZag.GetFocusedRowCellValue(colRMZ_ID))
+    End Sub
+
+    ''' <summary>The delivery methods, starting on the first, as FaktureSchedule does.</summary>
+    Private Sub PopulateCboNacinIsporuke()
+        Dim myIsporukaNacin() As String = Get_nizIsporukeNacin()
+        For Each s In myIsporukaNacin
+            cboNacinIsporuke.Properties.Items.Add(s)
+        Next
+        cboNacinIsporuke.SelectedIndex = 0
+    End Sub
+
+    ''' <summary>The delivery statuses (nizIsporukeStatus, which must be filled first), starting on the first, as FaktureSchedule does.</summary>
+    Private Sub PopulateCboStatusIsporuke()
+        For Each s In nizIsporukeStatus
+            cboStatusIsporuke.Properties.Items.Add(s)
+        Next
+        cboStatusIsporuke.SelectedIndex = 0
+    End Sub
+
+    ''' <summary>Opens the expiry-date movements of the focused line's item, as PrijenosniceForm does.</summary>
+    Private Sub KretanjeRokova()
+        Dim Sifra As String = ""
+        Try
+            Sifra = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
+        Catch ex As Exception
+            Sifra = ""
+        End Try
+
+        Dim frm As New KnjigaRokovaKretanje() With {
+            .mySifra = Sifra,
+            .Owner = Me}
+
+        frm.Show()
+    End Sub
+
+    ''' <summary>The kinds of item info (nizComboInfoFakt, which must be filled first), starting on the second, as KalkulacijeForm does.</summary>
+    Private Sub PopulateComboInfoArtikla()
+        For Each c As String In nizComboInfoFakt
+            comboInfoArtikla.Properties.Items.Add(c)
+        Next
+        comboInfoArtikla.SelectedIndex = 1
+    End Sub
+
 End Class
