@@ -306,10 +306,44 @@ Namespace DevExpress.XtraEditors
             If first Then _splitter.MinSize = value Else _splitter.MinExtra = value
         End Sub
 
+        ' While the designer builds the panels they are still small (their docking waits for the form's layout), so
+        ' controls anchored right or bottom would keep distances measured from that size; at EndInit the panels take
+        ' the sizes that the designer's Size and SplitterPosition give them and the controls their designer bounds again.
+        Private _initializing As Boolean
+        Private ReadOnly _designBounds As New Dictionary(Of Control, Rectangle)
+        Friend Arranging As Boolean
+
+        Friend Sub PanelControlAdded(c As Control)
+            If Not _initializing Then Return
+            _designBounds(c) = c.Bounds
+            AddHandler c.LocationChanged, AddressOf ChildBoundsSet
+            AddHandler c.SizeChanged, AddressOf ChildBoundsSet
+        End Sub
+
+        Private Sub ChildBoundsSet(sender As Object, e As EventArgs)
+            If _initializing AndAlso Not Arranging Then _designBounds(CType(sender, Control)) = CType(sender, Control).Bounds
+        End Sub
+
         Private Sub BeginInit() Implements ISupportInitialize.BeginInit
+            _initializing = True
         End Sub
 
         Private Sub EndInit() Implements ISupportInitialize.EndInit
+            _initializing = False
+            Dim w = ClientSize.Width, h = ClientSize.Height, pos = SplitterPosition
+            If _horizontal Then
+                Panel1.Size = New Size(pos, h)
+                Panel2.Size = New Size(Math.Max(0, w - pos - _splitter.Width), h)
+            Else
+                Panel1.Size = New Size(w, pos)
+                Panel2.Size = New Size(w, Math.Max(0, h - pos - _splitter.Height))
+            End If
+            For Each kv In _designBounds
+                RemoveHandler kv.Key.LocationChanged, AddressOf ChildBoundsSet
+                RemoveHandler kv.Key.SizeChanged, AddressOf ChildBoundsSet
+                kv.Key.Bounds = kv.Value
+            Next
+            _designBounds.Clear()
         End Sub
     End Class
 
@@ -338,6 +372,20 @@ Namespace DevExpress.XtraEditors
 
         Public Property CaptionLocation As Locations
         Public Property ShowCaption As Boolean
+
+        Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
+            MyBase.OnControlAdded(e)
+            _owner.PanelControlAdded(e.Control)
+        End Sub
+
+        Protected Overrides Sub OnLayout(levent As LayoutEventArgs)
+            _owner.Arranging = True
+            Try
+                MyBase.OnLayout(levent)
+            Finally
+                _owner.Arranging = False
+            End Try
+        End Sub
 
         Private Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
