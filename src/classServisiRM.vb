@@ -769,6 +769,47 @@ Public Class classServisiRM
 
 #End Region
 
+#Region " Upiti i zakljucivanje "
+    ''' <summary>
+    ''' The sales of articles between two dates for the article query. JeZbirno sums over the
+    ''' warehouses. Without the right to see customers the customer filter is not sent. The other
+    ''' filters of the service stay at what the other callers pass: all kinds of document, only
+    ''' valid pro-formas, any posting status.
+    ''' </summary>
+    Friend Shared Function ArtikalInfo_Datumi(ByVal Sifra As String, ByVal Kataloski As String, ByVal Naziv As String, ByVal Grupa As String,
+                                              ByVal JeZbirno As Boolean, ByVal Zamjenski As String, ByVal Kupac As Object, ByVal Proizvodjac As Object,
+                                              ByVal Brend As String, ByVal PravoKupci As Boolean, ByVal OdDat As Date, ByVal DoDat As Date) As DataTable
+        Dim dt As DataTable = Nothing
+        Dim sOdgovor As String = String.Empty
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            dt = client.ArtikalInfo_Datumi(gFirmaGUID, Sifra, Kataloski, Naziv, Grupa, JeZbirno, New Guid(GetUser.UserID), 0, True,
+                                           If(PravoKupci, NullToPrazno(Kupac), String.Empty), 0, Zamjenski, NullToPrazno(Proizvodjac), Brend, OdDat, DoDat, sOdgovor)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-ArtikalInfo_Datumi", ex.ToString)
+        End Try
+        If Not String.IsNullOrWhiteSpace(sOdgovor) Then ErrorMessage(sOdgovor)
+        Return dt
+    End Function
+
+    ''' <summary>Closes a service work order on the service; Knjizeno is the status it gets (1 closed).</summary>
+    Friend Shared Sub RadniNaloziServisiranja_Zakljuci(ByVal ZagID As Integer, ByVal Knjizeno As Integer)
+        Dim client As New CloudRM5.CloudRM5Client
+        client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        client.ClientCredentials.UserName.Password = gAutoLoginPassword
+        client.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRM5"))
+        Try
+            client.RadniNaloziServisiranja_Zakljuci(gFirmaGUID, ZagID, Knjizeno)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-RadniNaloziServisiranja_Zakljuci", ex.ToString)
+        End Try
+    End Sub
+#End Region
+
 #Region " Asinhrono "
 
     ''' <summary>Gives the table and the message to the form's callback on the form's thread.</summary>
@@ -789,7 +830,7 @@ Public Class classServisiRM
         Dim sOdgovor As String = String.Empty
         Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
         Try
-            dt = client.ProdajaArtiklaInfo(gFirmaGUID, Sifra, Kataloski, Naziv, Grupa, JeKupac, GetUser.UserID, CShort(VrstaDok),
+            dt = client.ProdajaArtiklaInfo(gFirmaGUID, Sifra, Kataloski, Naziv, Grupa, JeKupac, New Guid(GetUser.UserID), CShort(VrstaDok),
                                            SamoValidniPredracuni, Partner, CByte(Knjizeno), Zamjenski, String.Empty, String.Empty, sOdgovor)
             client.Close()
         Catch ex As Exception
@@ -1108,7 +1149,7 @@ Public Class classServisiRM
                                                         ByRef Poruka As String) As Integer
         Dim client As CloudRM.CloudRMClient = RM()
         Try
-            Fakture_IzRadnihNalogaVozila = client.Fakture_IzRadnihNalogaVozila(gFirmaGUID, NizRN, Kupac, FazID, Datum, NacinPlacanja, ObrJed, DPO, Valuta, SpojiKolicine, GetUser.UserID, VS, Poruka)
+            Fakture_IzRadnihNalogaVozila = client.Fakture_IzRadnihNalogaVozila(gFirmaGUID, NizRN, Kupac, FazID, Datum, NacinPlacanja, ObrJed, DPO, Valuta, SpojiKolicine, New Guid(GetUser.UserID), VS, Poruka)
             client.Close()
         Catch ex As Exception
             client.Abort()
