@@ -273,4 +273,70 @@ Partial Public Class classRMSta
         Return ds
     End Function
 
+    ' For the stock queries run on a thread: the form that gets the answer and what it asked for.
+    Private _clientApp As Windows.Forms.Form
+    Private _Akcija As String = String.Empty
+    Private _ImeForme As String = String.Empty
+
+    ''' <summary>
+    ''' For the queries run on a thread; Akcija names the query ("StanjaPoSkladistima" answers to
+    ''' the form's PopulateStanjaArtiklaCallBack(table, message)).
+    ''' </summary>
+    Sub New(ByVal ClientApp As Windows.Forms.Form, ByVal Akcija As String, ByVal ImeForme As String)
+        _clientApp = ClientApp
+        _Akcija = Akcija
+        _ImeForme = ImeForme
+    End Sub
+
+    ''' <summary>Gives the table and the message to the form's callback on the form's thread.</summary>
+    Private Sub Javi(ByVal Callback As String, ByVal dt As DataTable, ByVal sMsg As String)
+        If _clientApp Is Nothing OrElse _clientApp.IsDisposed Then Exit Sub
+        If dt Is Nothing Then dt = New DataTable("Stanja")
+        Dim forma As Object = _clientApp
+        _clientApp.Invoke(New MethodInvoker(Sub() CallByName(forma, Callback, CallType.Method, dt, NullToPrazno(sMsg))))
+    End Sub
+
+    ''' <summary>
+    ''' The article's stock per warehouse on the day (Skladiste 0 all warehouses; StaID the line
+    ''' being edited), to the form's PopulateStanjaArtiklaCallBack.
+    ''' </summary>
+    Friend Sub StanjeArtiklaPoSkladistimaAsync(ByVal Skladiste As Object, ByVal Sifra As String, ByVal Datum As Object, ByVal StaID As Integer)
+        Dim dt As DataTable = Nothing
+        Dim sMessage As String = String.Empty
+        Dim client As New CloudRM5.CloudRM5Client
+        PripremiKlijenta(client, "CloudRM5")
+        Try
+            dt = client.StanjeArtiklaPoSkladistima(gFirmaGUID, New Guid(GetUser.UserID), CDate(Datum), Sifra, StaID, CShort(Skladiste), sMessage)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            sMessage = ex.Message
+        End Try
+        Javi("PopulateStanjaArtiklaCallBack", dt, sMessage)
+    End Sub
+
+    ''' <summary>The article's stock in every warehouse today, to the form's PopulateStanjaArtiklaCallBack.</summary>
+    Friend Sub GetStanjaPoSkladistima(ByVal Sifra As String)
+        StanjeArtiklaPoSkladistimaAsync(0, Sifra, Now, 0)
+    End Sub
+
+    ''' <summary>
+    ''' Stock and value of the article P03_RMS_SIFRA in one warehouse on P40_RMS_DATUM_VRIJEME, to
+    ''' the form's PopulateStanjaArtiklaCallBack.
+    ''' </summary>
+    Friend Sub StanjeSaldoArtiklaNaSkladistuAsync(ByVal Skladiste As Object, ByVal VS As Object)
+        Dim dt As DataTable = Nothing
+        Dim sOdgovor As String = String.Empty
+        Dim client As New CloudRMServisi.CloudRMServisiClient
+        PripremiKlijenta(client, "CloudRMServisi")
+        Try
+            dt = client.StanjeSaldoArtiklaNaSkladistu(P40_RMS_DATUM_VRIJEME, gFirmaGUID, P03_RMS_SIFRA, CShort(Skladiste), CByte(VS), sOdgovor)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            sOdgovor = ex.Message
+        End Try
+        Javi("PopulateStanjaArtiklaCallBack", dt, sOdgovor)
+    End Sub
+
 End Class
