@@ -315,4 +315,70 @@ Partial Public Class classRMSta
         Javi("PopulateStanjaArtiklaCallBack", dt, sOdgovor)
     End Sub
 
+    ''' <summary>
+    ''' Loads a line together with the line it was made from (OtacStaID, e.g. the source line of a
+    ''' transfer): the service's table comes back and its first row fills this instance.
+    ''' </summary>
+    Friend Function LoadDva(ByVal StaID As Integer, ByVal OtacStaID As Integer) As DataTable
+        Dim dt As New DataTable("Stavke")
+        Dim client As New CloudRM.CloudRMClient
+        Dim WCFsuccess As Boolean = False
+        PripremiKlijenta(client, "CloudRM")
+        Try
+            Dim sMessage As String = ""
+            dt = client.LoadStaDva(gFirmaGUID, OtacStaID, StaID, sMessage)
+            client.Close()
+            WCFsuccess = True
+            PrikaziPoruku(sMessage)
+        Catch ex As Exception
+            GlobalServiceMessage("classRMSta-LoadDva", ex.ToString())
+        Finally
+            If WCFsuccess = False Then client.Abort()
+        End Try
+        If dt Is Nothing Then dt = New DataTable("Stavke")
+        If dt.Rows.Count > 0 Then PopuniIzReda(dt.Rows(0))
+        Return dt
+    End Function
+
+    ''' <summary>Deletes one line of a transfer on the service.</summary>
+    Friend Shared Sub DeletePrijenosnicaStavka(ByVal StaID As Integer)
+        Dim client As New CloudRM.CloudRMClient
+        Dim WCFsuccess As Boolean = False
+        PripremiKlijenta(client, "CloudRM")
+        Try
+            client.DeleteStaPri(gFirmaGUID, StaID)
+            client.Close()
+            WCFsuccess = True
+        Catch ex As Exception
+            GlobalServiceMessage("classRMSta-DeletePrijenosnicaStavka", ex.ToString())
+        Finally
+            If WCFsuccess = False Then client.Abort()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Saves the serial numbers of the documents listed in Zags ("120" or "120,95"); an empty
+    ''' result means saved, any text is the error.
+    ''' </summary>
+    Friend Shared Function SerijskiSnimi_DT_ZagID(ByVal Zags As String, ByVal dtSerBr As DataTable, ByVal iTip As Byte) As String
+        Dim client As New CloudRM.CloudRMClient
+        Dim WCFsuccess As Boolean = False
+        Dim rezultat As String = ""
+        Dim ds As New DataSet("SerBr")
+        ds.Tables.Add(dtSerBr.Copy())
+        PripremiKlijenta(client, "CloudRM")
+        Try
+            rezultat = client.Serijski_Snimi_DT_ZagID(gFirmaGUID, Zags, ds, iTip)
+            client.Close()
+            WCFsuccess = True
+        Catch ex As Exception
+            rezultat = ex.Message
+            GlobalServiceMessage("classRMSta-SerijskiSnimi_DT_ZagID", ex.ToString())
+        Finally
+            If WCFsuccess = False Then client.Abort()
+            ds.Dispose()
+        End Try
+        Return rezultat
+    End Function
+
 End Class

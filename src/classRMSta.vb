@@ -21,6 +21,7 @@ Partial Public Class classRMSta
     Public Property P05_RMS_IZLAZ As Decimal
     Public Property P06_RMS_UNESENIBARKOD As String
     Public Property P07_RMS_FC As Decimal
+    Public Property F07_RMS_FV As Decimal
     Public Property P08_RMS_ZAVISNI_NIV As Decimal
     Public Property P09_RMS_NC As Decimal
     Public Property P10_RMS_MARZA As Decimal
@@ -84,28 +85,8 @@ Partial Public Class classRMSta
             WCFsuccess = True
             If Not String.IsNullOrWhiteSpace(ErrString) Then ErrorMessage(ErrString)
 
-            ' Only the first row is used. A property maps to the column named by the part after
-            ' its 4-character prefix (P09_RMS_NC to RMS_NC), ignoring case.
-            If dt IsNot Nothing AndAlso dt.Rows.Count > 0 Then
-                Dim PropertyName As String = String.Empty
-                For Each ojbField As System.Reflection.PropertyInfo In Me.GetType().GetProperties()
-                    PropertyName = ojbField.Name.Substring(4)
-                    For Each ojbColumn As DataColumn In dt.Columns
-                        If ojbColumn.ColumnName.ToLower = PropertyName.ToLower Then
-                            Select Case ojbColumn.DataType
-                                Case GetType(Int16) : ojbField.SetValue(Me, NullToInt16(dt.Rows(0)(ojbColumn.ColumnName)), Nothing)
-                                Case GetType(Int32) : ojbField.SetValue(Me, NullToInt32(dt.Rows(0)(ojbColumn.ColumnName)), Nothing)
-                                Case GetType(String) : ojbField.SetValue(Me, NullToPrazno(dt.Rows(0)(ojbColumn.ColumnName)), Nothing)
-                                Case GetType(Date) : ojbField.SetValue(Me, NullToDatumPrazan(dt.Rows(0)(ojbColumn.ColumnName)), Nothing)
-                                Case GetType(Decimal) : ojbField.SetValue(Me, NullToNula(dt.Rows(0)(ojbColumn.ColumnName)), Nothing)
-                                Case GetType(Guid) : ojbField.SetValue(Me, NullToGuid(dt.Rows(0)(ojbColumn.ColumnName)), Nothing)
-                                Case Else : ojbField.SetValue(Me, dt.Rows(0)(ojbColumn.ColumnName), Nothing)
-                            End Select
-                            Exit For
-                        End If
-                    Next
-                Next
-            End If
+            ' Only the first row is used (see PopuniIzReda).
+            If dt IsNot Nothing AndAlso dt.Rows.Count > 0 Then PopuniIzReda(dt.Rows(0))
 
         Catch ex As Exception
             GlobalServiceMessage("classRMSta-LoadSta", ex.ToString())
@@ -113,6 +94,31 @@ Partial Public Class classRMSta
             If dt IsNot Nothing Then dt.Dispose()
             If WCFsuccess = False Then client.Abort()
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Sets the properties from a service row: a property maps to the column named by the part after
+    ''' its 4-character prefix (P09_RMS_NC to RMS_NC), ignoring case.
+    ''' </summary>
+    Private Sub PopuniIzReda(ByVal dRow As DataRow)
+        Dim PropertyName As String = String.Empty
+        For Each ojbField As System.Reflection.PropertyInfo In Me.GetType().GetProperties()
+            PropertyName = ojbField.Name.Substring(4)
+            For Each ojbColumn As DataColumn In dRow.Table.Columns
+                If ojbColumn.ColumnName.ToLower = PropertyName.ToLower Then
+                    Select Case ojbColumn.DataType
+                        Case GetType(Int16) : ojbField.SetValue(Me, NullToInt16(dRow(ojbColumn.ColumnName)), Nothing)
+                        Case GetType(Int32) : ojbField.SetValue(Me, NullToInt32(dRow(ojbColumn.ColumnName)), Nothing)
+                        Case GetType(String) : ojbField.SetValue(Me, NullToPrazno(dRow(ojbColumn.ColumnName)), Nothing)
+                        Case GetType(Date) : ojbField.SetValue(Me, NullToDatumPrazan(dRow(ojbColumn.ColumnName)), Nothing)
+                        Case GetType(Decimal) : ojbField.SetValue(Me, NullToNula(dRow(ojbColumn.ColumnName)), Nothing)
+                        Case GetType(Guid) : ojbField.SetValue(Me, NullToGuid(dRow(ojbColumn.ColumnName)), Nothing)
+                        Case Else : ojbField.SetValue(Me, dRow(ojbColumn.ColumnName), Nothing)
+                    End Select
+                    Exit For
+                End If
+            Next
+        Next
     End Sub
 
     ''' <summary>
