@@ -83,4 +83,45 @@ Partial Public Class ArtikliForm
         PopulateMRUIzArtikala(mruZamjenski, "ART_ZAMJENSKI")
     End Sub
 
+    ''' <summary>
+    ''' Shows the customs tariff's name for the code; an unknown code opens the tariff lookup (a
+    ''' cancelled lookup clears the code), as KalkulacijeForm does.
+    ''' </summary>
+    Private Sub txtCarinskaTarifa_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles txtCarinskaTarifa.LostFocus
+        If Not String.IsNullOrEmpty(txtCarinskaTarifa.Text) Then
+            Dim cCarinskaTar As New classCarinskeTarife(txtCarinskaTarifa.Text)
+            If Not String.IsNullOrEmpty(cCarinskaTar.CT_NAZIV) Then
+                lbnCarinskaTarifa.Text = cCarinskaTar.CT_NAZIV
+            Else
+                Dim BB As New CarinskeTarifeForm()
+                BB.PosiljalacVrijednost = txtCarinskaTarifa.Text
+                Select Case txtCarinskaTarifa.Text.Substring(0, 1)
+                    Case "/"
+                        BB.VrstaPoziva = VrstaPozivaEnum.KatBr
+                    Case "*"
+                        BB.VrstaPoziva = VrstaPozivaEnum.BarKod
+                    Case "-"
+                        BB.VrstaPoziva = VrstaPozivaEnum.Naziv
+                    Case Else
+                        BB.VrstaPoziva = VrstaPozivaEnum.Sifra
+                End Select
+                BB.SetTarifeCallBack = AddressOf CarinskaTarifaCallback
+                If BB.ShowDialog() <> DialogResult.OK Then
+                    txtCarinskaTarifa.Text = String.Empty
+                    lbnCarinskaTarifa.Text = String.Empty
+                End If
+                BB.Close()
+                BB.Dispose()
+            End If
+            cCarinskaTar.Dispose()
+        Else
+            lbnCarinskaTarifa.Text = String.Empty
+        End If
+    End Sub
+
+    Private Sub CarinskaTarifaCallback(ByVal str1 As String, ByVal str2 As String, ByVal Iznos As Decimal)
+        txtCarinskaTarifa.Text = str1
+        lbnCarinskaTarifa.Text = str2
+    End Sub
+
 End Class
