@@ -381,4 +381,63 @@ Partial Public Class classRMSta
         Return rezultat
     End Function
 
+    ''' <summary>Gives the DataSet and the message to the form's callback on the form's thread.</summary>
+    Private Sub JaviDS(ByVal Callback As String, ByVal ds As DataSet, ByVal sMsg As String)
+        If _clientApp Is Nothing OrElse _clientApp.IsDisposed Then Exit Sub
+        If ds Is Nothing Then ds = New DataSet("SerBr")
+        Dim forma As Object = _clientApp
+        _clientApp.Invoke(New MethodInvoker(Sub() CallByName(forma, Callback, CallType.Method, ds, NullToPrazno(sMsg))))
+    End Sub
+
+    ''' <summary>
+    ''' The serial numbers for the fields set by the form: P03 article, P01 line, P02 document,
+    ''' P37 kind of record (iNacin), P40 day, P38 0 incoming / 1 outgoing, P34 warehouse (or the
+    ''' contract approval for UCD records); to the form's PopulateSerijskeBrojeveNaStavciCallBack.
+    ''' </summary>
+    Private Sub PregledSerijskih()
+        Dim ds As DataSet = Nothing
+        Dim sMessage As String = String.Empty
+        Dim client As New CloudRM.CloudRMClient
+        PripremiKlijenta(client, "CloudRM")
+        Try
+            ds = client.PregledSerijskihBrojeva(gFirmaGUID, P03_RMS_SIFRA, P01_RMS_ID, P02_RMZ_ID, CByte(P37_RMS_STATUS), P40_RMS_DATUM_VRIJEME,
+                                                CByte(P38_RMS_OTACID), P34_RMS_POS_PRINTORDER, sMessage)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            sMessage = ex.Message
+        End Try
+        JaviDS("PopulateSerijskeBrojeveNaStavciCallBack", ds, sMessage)
+    End Sub
+
+    ''' <summary>Serial numbers of the line being edited (run on a thread), see PregledSerijskih.</summary>
+    Friend Sub SerijskiBrojeviPoStavciAsync()
+        PregledSerijskih()
+    End Sub
+
+    ''' <summary>Serial numbers and their locations for a whole document (run on a thread), see PregledSerijskih.</summary>
+    Friend Sub SerijskiBrojevi_LokacijePoDokumentuAsync()
+        PregledSerijskih()
+    End Sub
+
+    ''' <summary>
+    ''' Serial numbers for a transfer (run on a thread), the same fields as PregledSerijskih with
+    ''' P34 the source warehouse; the service gives no message.
+    ''' </summary>
+    Friend Sub SerijskiBrojevi_ZbogPrijenosnicaASYNC()
+        Dim ds As DataSet = Nothing
+        Dim sMessage As String = String.Empty
+        Dim client As New CloudRM.CloudRMClient
+        PripremiKlijenta(client, "CloudRM")
+        Try
+            ds = client.PregledSerijskihBrojevaZaPrijenosnice(gFirmaGUID, P03_RMS_SIFRA, P01_RMS_ID, P02_RMZ_ID, CByte(P37_RMS_STATUS), P40_RMS_DATUM_VRIJEME,
+                                                              CByte(P38_RMS_OTACID), CShort(P34_RMS_POS_PRINTORDER))
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            sMessage = ex.Message
+        End Try
+        JaviDS("PopulateSerijskeBrojeveNaStavciCallBack", ds, sMessage)
+    End Sub
+
 End Class
