@@ -810,6 +810,56 @@ Public Class classServisiRM
     End Sub
 #End Region
 
+#Region " Mobilni citaci "
+    ' Lines read by a handheld scanner, written into a document on the service. The answer is the
+    ' service's text (empty when all went in); a fault comes back as its message.
+
+    ''' <summary>Scanner lines into a calculation; the callers give no date, so today is sent.</summary>
+    Friend Shared Function MobilniCitaci_Kalkulacija(ByVal ZagID As Integer, ByVal Skladiste As Integer, ByVal VS As Short,
+                                                     ByVal DTStavke As DataTable, ByVal NoviDok As Boolean) As String
+        Dim odgovor As Integer = 0
+        Dim client As CloudRMServisi3.CloudRMServisi3Client = Servisi3()
+        Try
+            MobilniCitaci_Kalkulacija = client.Kalkulacije_MobilniCitaci(gFirmaGUID, ZagID, Skladiste, Today, VS, DTStavke, NoviDok, 0, 0, 0, odgovor)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            MobilniCitaci_Kalkulacija = ex.Message
+        End Try
+    End Function
+
+    ''' <summary>Scanner lines into an inventory on its date.</summary>
+    Friend Shared Function MobilniCitaci_Inventura(ByVal ZagID As Integer, ByVal Datum As Date, ByVal Skladiste As Integer, ByVal VS As Short,
+                                                   ByVal DTStavke As DataTable, ByVal NoviDok As Boolean) As String
+        Dim odgovor As Integer = 0
+        Dim client As CloudRMServisi3.CloudRMServisi3Client = Servisi3()
+        Try
+            MobilniCitaci_Inventura = client.Inventure_MobilniCitaci(gFirmaGUID, ZagID, Skladiste, Datum, VS, DTStavke, NoviDok, 0, 0, 0, odgovor)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            MobilniCitaci_Inventura = ex.Message
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Scanner lines into a transfer: ZagID and OtacID are its two headers, Skladiste/VS the source
+    ''' and Skladiste2/VS2 the destination warehouse; the callers give no date, so today is sent.
+    ''' </summary>
+    Friend Shared Function MobilniCitaci_Prijenosnica(ByVal ZagID As Integer, ByVal OtacID As Integer, ByVal Skladiste As Integer, ByVal VS As Short,
+                                                      ByVal Skladiste2 As Integer, ByVal VS2 As Short, ByVal DTStavke As DataTable, ByVal NoviDok As Boolean) As String
+        Dim odgovor As Integer = 0
+        Dim client As CloudRMServisi3.CloudRMServisi3Client = Servisi3()
+        Try
+            MobilniCitaci_Prijenosnica = client.Prijenosnice_MobilniCitaci(gFirmaGUID, ZagID, Skladiste, Today, VS, DTStavke, NoviDok, OtacID, Skladiste2, VS2, odgovor)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            MobilniCitaci_Prijenosnica = ex.Message
+        End Try
+    End Function
+#End Region
+
 #Region " Asinhrono "
 
     ''' <summary>Gives the table and the message to the form's callback on the form's thread.</summary>
