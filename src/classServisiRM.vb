@@ -860,6 +860,56 @@ Public Class classServisiRM
     End Function
 #End Region
 
+#Region " Wizardi "
+    ''' <summary>
+    ''' The articles offered for a supplier order: supplier, warehouse, lists (CSV) of producers,
+    ''' importers, groups, makes and brands, on the day. The service sends the DataSet as bytes,
+    ''' zipped when isZip says so; an empty DataSet on a fault.
+    ''' </summary>
+    Friend Shared Function NarudzbeDobav_Wizard(ByVal Dobavljac As String, ByVal Proizvodjaci As String, ByVal Skladiste As Short, ByVal Uvoznici As String,
+                                                ByVal Grupe As String, ByVal Marke As String, ByVal Brendovi As String, ByVal NaDan As Date) As DataSet
+        Dim ds As New DataSet("Stavke")
+        Dim isZip As Boolean = False
+        Dim client As CloudRMServisi2.CloudRMServisi2Client = Servisi2()
+        Try
+            Dim b As Byte() = client.NarudzbeDobavljaca_WizardStavkiByte(gFirmaGUID, Dobavljac, Skladiste, Proizvodjaci, Uvoznici, Grupe, Marke, Brendovi, NaDan,
+                                                                         GetUser.UserID, gNC, gK, gZ, isZip)
+            client.Close()
+            If b IsNot Nothing Then
+                Dim memStr As New IO.MemoryStream(b)
+                If isZip Then
+                    ds = UnZip_MS_HDD(memStr)
+                Else
+                    ds.ReadXml(memStr)
+                    memStr.Dispose()
+                End If
+            End If
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-NarudzbeDobav_Wizard", ex.ToString)
+        End Try
+        Return ds
+    End Function
+
+    ''' <summary>
+    ''' Adds to the invoice uZag the articles chosen by the wizard's filters (CSV lists; SamoNjegovi
+    ''' only what the customer already bought). Empty when done, else the service's refusal.
+    ''' </summary>
+    Friend Shared Function Fakture_StavkeWizard(ByVal Kupac As String, ByVal NaDan As Date, ByVal Skladiste As Short, ByVal VS As Short, ByVal VD As Short,
+                                                ByVal Proizvodjaci As String, ByVal Uvoznici As String, ByVal Grupe As String, ByVal Marke As String,
+                                                ByVal Brendovi As String, ByVal Rang As String, ByVal uZag As Integer, ByVal SamoNjegovi As Boolean) As String
+        Dim client As CloudRMServisi4.CloudRMServisi4Client = Servisi4()
+        Try
+            Fakture_StavkeWizard = client.Fakture_NoveStavkeWizard(gFirmaGUID, Kupac, NaDan, Skladiste, VS, VD, Proizvodjaci, Uvoznici, Grupe, Marke, Brendovi, Rang,
+                                                                   GetUser.UserID, uZag, SamoNjegovi)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Fakture_StavkeWizard = ex.Message
+        End Try
+    End Function
+#End Region
+
 #Region " Asinhrono "
 
     ''' <summary>Gives the table and the message to the form's callback on the form's thread.</summary>
