@@ -810,6 +810,106 @@ Public Class classServisiRM
     End Sub
 #End Region
 
+#Region " Mobilni citaci "
+    ' Lines read by a handheld scanner, written into a document on the service. The answer is the
+    ' service's text (empty when all went in); a fault comes back as its message.
+
+    ''' <summary>Scanner lines into a calculation; the callers give no date, so today is sent.</summary>
+    Friend Shared Function MobilniCitaci_Kalkulacija(ByVal ZagID As Integer, ByVal Skladiste As Integer, ByVal VS As Short,
+                                                     ByVal DTStavke As DataTable, ByVal NoviDok As Boolean) As String
+        Dim odgovor As Integer = 0
+        Dim client As CloudRMServisi3.CloudRMServisi3Client = Servisi3()
+        Try
+            MobilniCitaci_Kalkulacija = client.Kalkulacije_MobilniCitaci(gFirmaGUID, ZagID, Skladiste, Today, VS, DTStavke, NoviDok, 0, 0, 0, odgovor)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            MobilniCitaci_Kalkulacija = ex.Message
+        End Try
+    End Function
+
+    ''' <summary>Scanner lines into an inventory on its date.</summary>
+    Friend Shared Function MobilniCitaci_Inventura(ByVal ZagID As Integer, ByVal Datum As Date, ByVal Skladiste As Integer, ByVal VS As Short,
+                                                   ByVal DTStavke As DataTable, ByVal NoviDok As Boolean) As String
+        Dim odgovor As Integer = 0
+        Dim client As CloudRMServisi3.CloudRMServisi3Client = Servisi3()
+        Try
+            MobilniCitaci_Inventura = client.Inventure_MobilniCitaci(gFirmaGUID, ZagID, Skladiste, Datum, VS, DTStavke, NoviDok, 0, 0, 0, odgovor)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            MobilniCitaci_Inventura = ex.Message
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Scanner lines into a transfer: ZagID and OtacID are its two headers, Skladiste/VS the source
+    ''' and Skladiste2/VS2 the destination warehouse; the callers give no date, so today is sent.
+    ''' </summary>
+    Friend Shared Function MobilniCitaci_Prijenosnica(ByVal ZagID As Integer, ByVal OtacID As Integer, ByVal Skladiste As Integer, ByVal VS As Short,
+                                                      ByVal Skladiste2 As Integer, ByVal VS2 As Short, ByVal DTStavke As DataTable, ByVal NoviDok As Boolean) As String
+        Dim odgovor As Integer = 0
+        Dim client As CloudRMServisi3.CloudRMServisi3Client = Servisi3()
+        Try
+            MobilniCitaci_Prijenosnica = client.Prijenosnice_MobilniCitaci(gFirmaGUID, ZagID, Skladiste, Today, VS, DTStavke, NoviDok, OtacID, Skladiste2, VS2, odgovor)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            MobilniCitaci_Prijenosnica = ex.Message
+        End Try
+    End Function
+#End Region
+
+#Region " Wizardi "
+    ''' <summary>
+    ''' The articles offered for a supplier order: supplier, warehouse, lists (CSV) of producers,
+    ''' importers, groups, makes and brands, on the day. The service sends the DataSet as bytes,
+    ''' zipped when isZip says so; an empty DataSet on a fault.
+    ''' </summary>
+    Friend Shared Function NarudzbeDobav_Wizard(ByVal Dobavljac As String, ByVal Proizvodjaci As String, ByVal Skladiste As Short, ByVal Uvoznici As String,
+                                                ByVal Grupe As String, ByVal Marke As String, ByVal Brendovi As String, ByVal NaDan As Date) As DataSet
+        Dim ds As New DataSet("Stavke")
+        Dim isZip As Boolean = False
+        Dim client As CloudRMServisi2.CloudRMServisi2Client = Servisi2()
+        Try
+            Dim b As Byte() = client.NarudzbeDobavljaca_WizardStavkiByte(gFirmaGUID, Dobavljac, Skladiste, Proizvodjaci, Uvoznici, Grupe, Marke, Brendovi, NaDan,
+                                                                         GetUser.UserID, gNC, gK, gZ, isZip)
+            client.Close()
+            If b IsNot Nothing Then
+                Dim memStr As New IO.MemoryStream(b)
+                If isZip Then
+                    ds = UnZip_MS_HDD(memStr)
+                Else
+                    ds.ReadXml(memStr)
+                    memStr.Dispose()
+                End If
+            End If
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-NarudzbeDobav_Wizard", ex.ToString)
+        End Try
+        Return ds
+    End Function
+
+    ''' <summary>
+    ''' Adds to the invoice uZag the articles chosen by the wizard's filters (CSV lists; SamoNjegovi
+    ''' only what the customer already bought). Empty when done, else the service's refusal.
+    ''' </summary>
+    Friend Shared Function Fakture_StavkeWizard(ByVal Kupac As String, ByVal NaDan As Date, ByVal Skladiste As Short, ByVal VS As Short, ByVal VD As Short,
+                                                ByVal Proizvodjaci As String, ByVal Uvoznici As String, ByVal Grupe As String, ByVal Marke As String,
+                                                ByVal Brendovi As String, ByVal Rang As String, ByVal uZag As Integer, ByVal SamoNjegovi As Boolean) As String
+        Dim client As CloudRMServisi4.CloudRMServisi4Client = Servisi4()
+        Try
+            Fakture_StavkeWizard = client.Fakture_NoveStavkeWizard(gFirmaGUID, Kupac, NaDan, Skladiste, VS, VD, Proizvodjaci, Uvoznici, Grupe, Marke, Brendovi, Rang,
+                                                                   GetUser.UserID, uZag, SamoNjegovi)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Fakture_StavkeWizard = ex.Message
+        End Try
+    End Function
+#End Region
+
 #Region " Asinhrono "
 
     ''' <summary>Gives the table and the message to the form's callback on the form's thread.</summary>
