@@ -794,6 +794,26 @@ Public Class classServisiRM
         Return dt
     End Function
 
+    ''' <summary>
+    ''' The sales of the articles of a document (PLUovi, the codes the document passed) for the
+    ''' article query. JeZbirno sums over the warehouses; the service takes no customer filter, so
+    ''' PravoKupci changes nothing here.
+    ''' </summary>
+    Friend Shared Function ArtikalInfo_ZaDokument(ByVal PLUovi As String, ByVal JeZbirno As Boolean, ByVal PravoKupci As Boolean) As DataTable
+        Dim dt As DataTable = Nothing
+        Dim sOdgovor As String = String.Empty
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            dt = client.ArtikalInfoPoDokumentu(gFirmaGUID, PLUovi, JeZbirno, New Guid(GetUser.UserID), sOdgovor)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-ArtikalInfo_ZaDokument", ex.ToString)
+        End Try
+        If Not String.IsNullOrWhiteSpace(sOdgovor) Then ErrorMessage(sOdgovor)
+        Return dt
+    End Function
+
     ''' <summary>Closes a service work order on the service; Knjizeno is the status it gets (1 closed).</summary>
     Friend Shared Sub RadniNaloziServisiranja_Zakljuci(ByVal ZagID As Integer, ByVal Knjizeno As Integer)
         Dim client As New CloudRM5.CloudRM5Client
