@@ -814,6 +814,50 @@ Public Class classServisiRM
         Return dt
     End Function
 
+    ''' <summary>
+    ''' The production orders that can go onto a transfer into the warehouse Sklad on the day, for
+    ''' the order split dialog; the first table of the service's answer.
+    ''' </summary>
+    Friend Shared Function PopulateGridRN_zaPrijenosnicu(ByVal Sklad As Integer, ByVal NaDan As Date) As DataTable
+        Dim ds As DataSet = Nothing
+        Dim client As CloudRMServisi4.CloudRMServisi4Client = Servisi4()
+        Try
+            ds = client.PopulateGridRadnihnalogaZaPrijenosnicu(gFirmaGUID, CShort(Sklad), NaDan)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-PopulateGridRN_zaPrijenosnicu", ex.ToString)
+        End Try
+        If ds Is Nothing OrElse ds.Tables.Count = 0 Then Return Nothing
+        Return ds.Tables(0)
+    End Function
+
+    ''' <summary>Refreshes the purchase prices of the material lines of a production order (all the lines in dt).</summary>
+    Friend Shared Sub RadniNalozi_OsvjeziNC_SveStavke(ByVal dt As DataTable)
+        OsvjeziNCMaterijala(0, 0, dt, 0)
+    End Sub
+
+    ''' <summary>Refreshes the purchase price of one material line (StaID, of the order line OtacID).</summary>
+    Friend Shared Sub RadniNalozi_OsvjeziNC_Stavka(ByVal StaID As Integer, ByVal OtacID As Integer, ByVal dt As DataTable)
+        OsvjeziNCMaterijala(StaID, OtacID, dt, 1)
+    End Sub
+
+    Private Shared Sub OsvjeziNCMaterijala(ByVal StaID As Integer, ByVal OtacID As Integer, ByVal dt As DataTable, ByVal SamoStavka As Byte)
+        Dim client As New CloudRM7.CloudRM7Client
+        client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        client.ClientCredentials.UserName.Password = gAutoLoginPassword
+        client.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRM7"))
+        Dim odgovor As CloudRM7.RobnoSnimiResponse = Nothing
+        Try
+            odgovor = client.RadniNalozi_OsvjeziNCMaterijala(New CloudRM7.RNRequest(gFirmaGUID, StaID, OtacID, dt, SamoStavka))
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-RadniNalozi_OsvjeziNCMaterijala", ex.ToString)
+        End Try
+        If odgovor IsNot Nothing AndAlso Not String.IsNullOrWhiteSpace(odgovor.sOdgovor) Then ErrorMessage(odgovor.sOdgovor)
+    End Sub
+
     ''' <summary>Closes a service work order on the service; Knjizeno is the status it gets (1 closed).</summary>
     Friend Shared Sub RadniNaloziServisiranja_Zakljuci(ByVal ZagID As Integer, ByVal Knjizeno As Integer)
         Dim client As New CloudRM5.CloudRM5Client
