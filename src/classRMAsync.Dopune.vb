@@ -13,4 +13,12 @@ Partial Public Class classRMAsync
         PopulateGridZaglavlja(3, ZaSkladiste, VD, iVrsta, Godina, Mjesec)
     End Sub
 
+    ''' <summary>The helper-document headers of a year (PomocniDokumentiForm), realized ones too: handed to the screen and returned.</summary>
+    Friend Function PopulateGridZagPomocniDokumenti(Godina As Int16) As DataTable
+        Dim myDT As DataTable = classRMZag.PopulateGridZagPomocniDokumenti(0, Godina)
+        _clientApp.Invoke(_callClient, New Object() {myDT, String.Empty})
+        Threading.Thread.Sleep(1)
+        Return myDT
+    End Function
+
 End Class

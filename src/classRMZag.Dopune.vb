@@ -523,4 +523,90 @@ Partial Public Class classRMZag
 
 #End Region
 
+#Region "Dopune 2"
+
+    ''' <summary>The delivery-manager headers (kind 9 of classRMAsync); no warehouse.</summary>
+    Friend Shared Function PopulateGridMenadzerIsporuka(ByVal VD As Short, ByVal Vrsta As Short, ByVal Godina As Short, ByVal Mjesec As Short) As DataTable
+        Dim dt As DataTable = Nothing
+        Dim IsZip As Boolean = False
+        Dim Odgovor As String = ""
+        Dim wSVC As CloudRM4.CloudRM4Client = KlijentRM4()
+        Try
+            Dim bajtovi() As Byte = wSVC.PopulateGridManagerIsporukaByte(gFirmaGUID, Godina, "", Mjesec, VD, Vrsta, GetUser.UserID, "", IsZip, Odgovor)
+            wSVC.Close()
+            dt = TablicaIzBajtova(bajtovi, IsZip)
+        Catch ex As Exception
+            wSVC.Abort()
+            Call GlobalServiceMessage("classRMZag-PopulateGridMenadzerIsporuka", ex.ToString)
+        End Try
+        Return ZaglavljaIliPoruka(dt, Odgovor)
+    End Function
+
+    ''' <summary>The helper-document headers of a year; Realizirani 0 leaves out the realized ones, 1 shows them too.</summary>
+    Friend Shared Function PopulateGridZagPomocniDokumenti(ByVal Realizirani As Byte, ByVal Godina As Short) As DataTable
+        Dim dt As DataTable = Nothing
+        Dim IsZip As Boolean = False
+        Dim sMessage As String = ""
+        Dim wSVC As New CloudRMServisi3.CloudRMServisi3Client
+        wSVC.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        wSVC.ClientCredentials.UserName.Password = gAutoLoginPassword
+        wSVC.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudRMServisi3"))
+        Try
+            Dim bajtovi() As Byte = wSVC.PomDok_PopulateGridZag(gFirmaGUID, Godina, Realizirani, sMessage, IsZip)
+            wSVC.Close()
+            dt = TablicaIzBajtova(bajtovi, IsZip)
+        Catch ex As Exception
+            wSVC.Abort()
+            Call GlobalServiceMessage("classRMZag-PopulateGridZagPomocniDokumenti", ex.ToString)
+        End Try
+        Return ZaglavljaIliPoruka(dt, sMessage)
+    End Function
+
+    ''' <summary>Moves the lines StaNiz (comma-separated RMS_ID) of document ZagID to a new document; returns its ID (0 on error).</summary>
+    Friend Shared Function CijepanjeDokumenta(ByVal ZagID As Integer, ByVal StaNiz As String) As Integer
+        Dim NoviID As Integer = 0
+        Dim sMessage As String = ""
+        Dim wSVC As New CloudRM5.CloudRM5Client
+        wSVC.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        wSVC.ClientCredentials.UserName.Password = gAutoLoginPassword
+        wSVC.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudRM5"))
+        Try
+            NoviID = wSVC.CijepanjeDokumneta(gFirmaGUID, ZagID, StaNiz, sMessage)
+            wSVC.Close()
+            If Not String.IsNullOrWhiteSpace(sMessage) Then ErrorMessage(sMessage)
+        Catch ex As Exception
+            wSVC.Abort()
+            Call GlobalServiceMessage("classRMZag-CijepanjeDokumenta", ex.ToString)
+        End Try
+        Return NoviID
+    End Function
+
+    ''' <summary>Marks the advance invoice AvansnaID as reversed by the new document NovaStornoID.</summary>
+    Friend Sub OznaciAvansnuFakturuStorniranom(ByVal AvansnaID As Integer, ByVal NovaStornoID As Integer)
+        Dim wSVC As CloudRM.CloudRMClient = KlijentRM()
+        Try
+            wSVC.OznaciAvansnuFakturuStorniranom(gFirmaGUID, AvansnaID, NovaStornoID)
+            wSVC.Close()
+        Catch ex As Exception
+            wSVC.Abort()
+            Call GlobalServiceMessage("classRMZag-OznaciAvansnuFakturuStorniranom", ex.ToString)
+        End Try
+    End Sub
+
+    ''' <summary>A service byte answer (zipped, or XML with its schema) as its first table; Nothing when empty.</summary>
+    Private Shared Function TablicaIzBajtova(ByVal bajtovi() As Byte, ByVal IsZip As Boolean) As DataTable
+        If bajtovi Is Nothing OrElse bajtovi.Length = 0 Then Return Nothing
+        Dim ds As DataSet
+        If IsZip Then
+            ds = UnZip_MS_HDD(New IO.MemoryStream(bajtovi))
+        Else
+            ds = New DataSet
+            ds.ReadXml(New IO.MemoryStream(bajtovi), XmlReadMode.ReadSchema)
+        End If
+        If ds IsNot Nothing AndAlso ds.Tables.Count > 0 Then Return ds.Tables(0)
+        Return Nothing
+    End Function
+
+#End Region
+
 End Class
