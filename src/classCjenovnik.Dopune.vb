@@ -113,4 +113,23 @@ Partial Public Class classCjenovnik
         Return odgovor
     End Function
 
+    ''' <summary>
+    ''' Copies the price-list rows of the article Sifra in every warehouse to the new code NovaSifra
+    ''' (as classArtikal.Clone2Cache does for the article), unless the new code already has one
+    ''' there, and writes the cache.
+    ''' </summary>
+    Friend Shared Sub Clone2Cache(ByVal Sifra As String, ByVal NovaSifra As String)
+        Dim redovi() As DataRow = (From r In cacheSkladCijene.AsEnumerable Where NullToPrazno(r("SKC_SIFRA")) = Sifra).ToArray
+        If redovi.Length = 0 Then Exit Sub
+        For Each r As DataRow In redovi
+            If cacheSkladCijene.Rows.Find(New Object() {r("SKC_SKLADISTE"), NovaSifra}) IsNot Nothing Then Continue For
+            Dim n As DataRow = cacheSkladCijene.NewRow
+            n.ItemArray = r.ItemArray
+            n("SKC_SIFRA") = NovaSifra
+            cacheSkladCijene.Rows.Add(n)
+        Next
+        cacheSkladCijene.AcceptChanges()
+        WriteCacheXML_Async(cacheSkladCijene, "tblSkladCijene", Now)
+    End Sub
+
 End Class
