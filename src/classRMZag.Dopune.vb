@@ -544,6 +544,15 @@ Partial Public Class classRMZag
 
     ''' <summary>The helper-document headers of a year; Realizirani 0 leaves out the realized ones, 1 shows them too.</summary>
     Friend Shared Function PopulateGridZagPomocniDokumenti(ByVal Realizirani As Byte, ByVal Godina As Short) As DataTable
+        Return PomDokZaglavlja(Godina, Realizirani, "PopulateGridZagPomocniDokumenti")
+    End Function
+
+    ''' <summary>The helper-document headers for the service screen (ID 1 when its "new documents" box is ticked, else 0); PrikaziRealizovane 1 shows the realized ones too.</summary>
+    Friend Shared Function PopulateGridServisPomocniDokumenti(ByVal ID As Short, ByVal PrikaziRealizovane As Byte) As DataTable
+        Return PomDokZaglavlja(ID, PrikaziRealizovane, "PopulateGridServisPomocniDokumenti")
+    End Function
+
+    Private Shared Function PomDokZaglavlja(ByVal ID As Integer, ByVal PrikaziRealizovane As Byte, ByVal Poziv As String) As DataTable
         Dim dt As DataTable = Nothing
         Dim IsZip As Boolean = False
         Dim sMessage As String = ""
@@ -552,12 +561,12 @@ Partial Public Class classRMZag
         wSVC.ClientCredentials.UserName.Password = gAutoLoginPassword
         wSVC.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudRMServisi3"))
         Try
-            Dim bajtovi() As Byte = wSVC.PomDok_PopulateGridZag(gFirmaGUID, Godina, Realizirani, sMessage, IsZip)
+            Dim bajtovi() As Byte = wSVC.PomDok_PopulateGridZag(gFirmaGUID, ID, PrikaziRealizovane, sMessage, IsZip)
             wSVC.Close()
             dt = TablicaIzBajtova(bajtovi, IsZip)
         Catch ex As Exception
             wSVC.Abort()
-            Call GlobalServiceMessage("classRMZag-PopulateGridZagPomocniDokumenti", ex.ToString)
+            Call GlobalServiceMessage("classRMZag-" & Poziv, ex.ToString)
         End Try
         Return ZaglavljaIliPoruka(dt, sMessage)
     End Function
@@ -590,6 +599,55 @@ Partial Public Class classRMZag
         Catch ex As Exception
             wSVC.Abort()
             Call GlobalServiceMessage("classRMZag-OznaciAvansnuFakturuStorniranom", ex.ToString)
+        End Try
+    End Sub
+
+    ''' <summary>The invoices issued to the partner up to NaDan from the warehouse that can still be reversed.</summary>
+    Friend Shared Function ListaFakturaZaStorniranjeZaPartnera(ByVal Partner As String, ByVal NaDan As Date, ByVal Skladiste As Short) As DataTable
+        Dim ds As DataSet = Nothing
+        Dim wSVC As CloudRM.CloudRMClient = KlijentRM()
+        Try
+            ds = wSVC.ListaIzdatihFakturaZaMoguciStornoZaPartnera(gFirmaGUID, Skladiste, Partner, NaDan)
+            wSVC.Close()
+        Catch ex As Exception
+            wSVC.Abort()
+            Call GlobalServiceMessage("classRMZag-ListaFakturaZaStorniranjeZaPartnera", ex.ToString)
+        End Try
+        If ds IsNot Nothing AndAlso ds.Tables.Count > 0 Then Return ds.Tables(0)
+        Return Nothing
+    End Function
+
+    ''' <summary>The lines of tender zaTender for FaktureForm, handed to the form's StavkeTenderaCallback.</summary>
+    Friend Sub PovuciStavkeTendera(ByVal zaTender As Integer)
+        StavkeTenderaFormi(zaTender, "PovuciStavkeTendera")
+    End Sub
+
+    ''' <summary>The lines of tender zaTender for KalkulacijeForm, handed to the form's StavkeTenderaCallback.</summary>
+    Friend Sub NapuniStavkeTendera1(ByVal zaTender As Integer)
+        StavkeTenderaFormi(zaTender, "NapuniStavkeTendera1")
+    End Sub
+
+    ''' <summary>The lines of tender zaTender for NarudzbeDobavForm, handed to the form's StavkeTenderaCallback.</summary>
+    Friend Sub PopulateTenderiStavke2(ByVal zaTender As Integer)
+        StavkeTenderaFormi(zaTender, "PopulateTenderiStavke2")
+    End Sub
+
+    ''' <summary>Loads the tender's lines on the calling thread and invokes the form's callback with them and the service's message.</summary>
+    Private Sub StavkeTenderaFormi(ByVal zaTender As Integer, ByVal Poziv As String)
+        Dim dt As DataTable = Nothing
+        Dim sOdgovor As String = ""
+        Dim wSVC As CloudRMServisi.CloudRMServisiClient = KlijentRMServisi()
+        Try
+            dt = wSVC.Tenderi_LoadSta(gFirmaGUID, zaTender, sOdgovor)
+            wSVC.Close()
+        Catch ex As Exception
+            wSVC.Abort()
+            Call GlobalServiceMessage("classRMZag-" & Poziv, ex.ToString)
+        End Try
+        If dt Is Nothing Then dt = New DataTable("Tenderi")
+        Try
+            _ClientForm.Invoke(_callClientFinal, New Object() {dt, sOdgovor})
+        Catch jkl As ObjectDisposedException
         End Try
     End Sub
 
