@@ -18,6 +18,7 @@ Partial Public Class POSForm
     Public Sub New(ByVal PuniEkran As Boolean)
         InitializeComponent()
         mojPuniEkran = PuniEkran
+        putDoXML = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Line_POSForm.xml"
     End Sub
 
     ''' <summary>Shows the receipt total in the total label.</summary>
@@ -68,5 +69,560 @@ Partial Public Class POSForm
     Private Sub BindOsnovniGrid()
         GCC.DataSource = classRMOffLine.cachoRM.Tables("tblRMSta").Clone()
     End Sub
+
+
+    ''' <summary>The progress windows of the till (the pump totals, the exchange of receipts).</summary>
+    Private fPomForm As PomocnaShowForm
+    Private fPom2Form As PomocnaShow2Form
+    Private Delegate Sub ProgresTekstDelegat(ByVal tekst As String)
+
+#Region "Unos stavki"
+
+    ''' <summary>
+    ''' Adds the article in myArtikalStruktura (or, when none is loaded, the code in txtSifra) to the
+    ''' receipt with the quantity and discount of the entry fields, computed by classRMSta as the
+    ''' coupon and the touch till compute a line. A line of the same article, price and discount takes
+    ''' the quantity instead, unless NovaStavka, the till's NeSastavljajStavke or a print order (fuel
+    ''' lines 10 and 20) asks for a line of its own.
+    ''' </summary>
+    Private Sub DodajStavku(ByVal NovaStavka As Boolean, ByVal PrintOrder As Integer)
+        If String.IsNullOrWhiteSpace(myArtikalStruktura.NazivZaLablu) Then
+            myArtikalStruktura = classCjenovnik.GetArtikalNameEx(txtSifra.Text, GetKasa.Skladiste, True)
+            If String.IsNullOrWhiteSpace(myArtikalStruktura.NazivZaLablu) Then Exit Sub
+        End If
+        If GCC.DataSource Is Nothing Then BindOsnovniGrid()
+        Dim dtRacun As DataTable = CType(GCC.DataSource, DataTable)
+
+        ' A bar code of a pack multiplies the quantity and may carry its own discount.
+        Dim kolicina As Decimal = NullToNula(ceKolicina.EditValue)
+        If myBarKodMultiplikator > 1 Then kolicina *= myBarKodMultiplikator
+        Dim popust As Decimal = NullToNula(cePopust.EditValue)
+        If myBarKodPopust <> 0 Then popust = myBarKodPopust
+
+        Dim drStavka As DataRow = Nothing
+        If Not NovaStavka AndAlso Not GetKasa.NeSastavljajStavke AndAlso PrintOrder = 0 Then
+            For Each dr As DataRow In dtRacun.Rows
+                If NullToPrazno(dr("RMS_SIFRA")) = myArtikalStruktura.Sifra AndAlso NullToNula(dr("RMS_POPUSTPOS")) = FMDec(popust, 2) AndAlso
+                    NullToNula(dr("RMS_MPC")) = FMDec(myArtikalStruktura.MPC, 2) Then
+                    drStavka = dr
+                    kolicina += NullToNula(dr("RMS_IZLAZ"))
+                    Exit For
+                End If
+            Next
+        End If
+
+        Dim sta As New classRMSta
+        sta.P03_RMS_SIFRA = myArtikalStruktura.Sifra
+        sta.P05_RMS_IZLAZ = kolicina
+        sta.P09_RMS_NC = myArtikalStruktura.NC
+        sta.F10_RMS_MARZAPOS = 0
+        sta.P10_RMS_MARZA = 0
+        sta.P11_RMS_VPC = myArtikalStruktura.VPC
+        sta.P12_RMS_MPC = myArtikalStruktura.MPC
+        sta.P13_RMS_POPUSTPOS = popust
+        sta.P14_RMS_POPUSTV = 0
+        sta.P18_RMS_POREZPOS = CDec(myArtikalStruktura.PorezPos)
+        sta.PreracunFaktSta("ceMPC", drSkladPOS("POS_VRSTA_SKLADISTA"), 0, 0)
+
+        If drStavka Is Nothing Then
+            drStavka = dtRacun.NewRow
+            drStavka("RMS_ID") = NewInt()
+            drStavka("RMZ_ID") = -1
+            drStavka("RMS_SIFRA") = myArtikalStruktura.Sifra
+            drStavka("ART_KATBR") = NullToPrazno(myArtikalStruktura.KatBr)
+            drStavka("ART_NAZIV") = myArtikalStruktura.Naziv
+            drStavka("RMS_TARIFA") = myArtikalStruktura.Tarifa
+            drStavka("RMS_POREZPOS") = FMDec(CDec(myArtikalStruktura.PorezPos), 2)
+            drStavka("RMS_POPUSTOPIS") = NullToPrazno(myArtikalStruktura.PopustOpis)
+            drStavka("RMS_POPUSTRACUNICA") = NullToPrazno(myArtikalStruktura.PopustRacunica)
+            drStavka("ART_POS_PLUKASE") = myArtikalStruktura.POS_PLUKase
+            drStavka("ART_JM") = NullToPrazno(myArtikalStruktura.JM)
+            drStavka("RMS_UNESENIBARKOD") = NullToPrazno(myArtikalStruktura.BarKodPronadjeni)
+            drStavka("RMS_POS_PRINTORDER") = PrintOrder
+            drStavka("RMS_POS_UDIOZAVODA") = myArtikalStruktura.UdioZavoda
+            drStavka("RMS_SERBR") = ""
+            drStavka("RMS_POS_DOKTOR") = ""
+            drStavka("RMS_STATUS") = 0
+            drStavka("RMS_DODATNIOPIS") = NullToPrazno(myArtikalStruktura.DodatniOpisStavke)
+            drStavka("ART_GRUPA") = myArtikalStruktura.GrupaID
+            dtRacun.Rows.Add(drStavka)
+        End If
+        drStavka("RMS_IZLAZ") = FMDec(kolicina, gK)
+        drStavka("RMS_NC") = FMDec(sta.P09_RMS_NC, gNC)
+        drStavka("RMS_MARZA") = FMDec(sta.P10_RMS_MARZA, gZ)
+        drStavka("RMS_VPC") = FMDec(sta.P11_RMS_VPC, gZ)
+        drStavka("RMS_POREZ") = FMDec(sta.P19_RMS_POREZ, 10)
+        drStavka("RMS_MPC") = FMDec(sta.P12_RMS_MPC, 2)
+        drStavka("RMS_POPUSTPOS") = FMDec(sta.P13_RMS_POPUSTPOS, 2)
+        drStavka("RMS_POPUSTV") = FMDec(sta.P14_RMS_POPUSTV, 2)
+        drStavka("RMS_IZLAZNV") = FMDec(sta.P25_RMS_IZLAZNV, 2)
+        drStavka("RMS_IZLAZMARZAV") = FMDec(sta.P26_RMS_IZLAZMARZAV, 2)
+        drStavka("RMS_IZLAZVPV") = FMDec(sta.P27_RMS_IZLAZVPV, 2)
+        drStavka("RMS_IZLAZPOREZV") = FMDec(sta.P28_RMS_IZLAZPOREZV, 2)
+        drStavka("RMS_IZLAZMPV") = FMDec(sta.P29_RMS_IZLAZMPV, 2)
+        sta.Dispose()
+
+        GCC.RefreshDataSource()
+        PostaviIznos(FMDec(CDec(colRMS_IZLAZMPV.SummaryItem.SummaryValue.ToString), 2))
+
+        ' From the first line on a receipt is open, and print and edit are enabled.
+        bSlobodniRezim = False
+        NavBarPrint.Enabled = True
+        NavBarIzmjeni.Enabled = True
+        btnPrint.Enabled = True
+        btnIzmjeni.Enabled = True
+
+        ClearSta(False)
+        myArtikalStruktura = Nothing
+        txtSifra.Focus()
+        txtSifra.SelectAll()
+    End Sub
+
+    ''' <summary>
+    ''' Empties the entry fields of one line (code, quantity 1, discount 0, stock); with SaKupcem also
+    ''' the buyer, the prescription and the debt limit, which belong to the whole receipt.
+    ''' </summary>
+    Private Sub ClearSta(ByVal SaKupcem As Boolean)
+        txtSifra.Text = String.Empty
+        lbnSifra.Text = String.Empty
+        ceKolicina.EditValue = FMDec(1D, gK)
+        cePopust.EditValue = FMDec(0D, 2)
+        lblRaspolozivo.Text = String.Empty
+        myBarKodMultiplikator = 1
+        myBarKodPopust = 0
+        If SaKupcem Then
+            txtKupac.Text = String.Empty
+            lbnKupac.Text = String.Empty
+            txtRecept.Text = String.Empty
+            lblPreostaloDug.Text = String.Empty
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Shows the entry fields the till's parameters ask for: the buyer when it is entered by code (0)
+    ''' or by recipient (1), the salesman when he is chosen, the discount when it is typed directly,
+    ''' the stock when it is checked per line (NakonPrintanjaOcistiStavke, as RacunIzPredracunaProc).
+    ''' </summary>
+    Private Sub PostaviPanelUnosa()
+        Dim saKupcem As Boolean = (GetKasa.UnosPartnera = 0 OrElse GetKasa.UnosPartnera = 1)
+        lblKupac.Visible = saKupcem
+        txtKupac.Visible = saKupcem
+        lbnKupac.Visible = saKupcem
+        lblKomercijalist.Visible = GetKasa.OdabirKomercijaliste
+        LookUpKomercijalist.Visible = GetKasa.OdabirKomercijaliste
+        cePopust.Enabled = GetKasa.UnosPopustaDirektno
+        lblRaspolozivo.Visible = GetKasa.NakonPrintanjaOcistiStavke
+    End Sub
+
+    ''' <summary>Stops all work in the till (no store is defined for it); only leaving it stays open.</summary>
+    Private Sub OnemoguciRad()
+        radOnemogucen = True
+        UnosDokPanel.Enabled = False
+        ArtikliDokPanel.Enabled = False
+        GCC.Enabled = False
+        NavBarPrint.Enabled = False
+        NavBarIzmjeni.Enabled = False
+        btnPrint.Enabled = False
+        btnIzmjeni.Enabled = False
+    End Sub
+
+    ''' <summary>
+    ''' Sorts the articles grid by code and focuses the first article whose code is not below
+    ''' Sifra, so that the seller finds the article that was not found by its code.
+    ''' </summary>
+    Private Sub PodesiSortGVArtikala(ByVal Sifra As String)
+        gvArtikli.ClearSorting()
+        colSKC_SIFRA2.SortOrder = DevExpress.Data.ColumnSortOrder.Ascending
+        For i As Integer = 0 To gvArtikli.RowCount - 1
+            If String.Compare(NullToPrazno(gvArtikli.GetRowCellValue(i, colSKC_SIFRA2)), Sifra, StringComparison.OrdinalIgnoreCase) >= 0 Then
+                gvArtikli.FocusedRowHandle = i
+                gvArtikli.MakeRowVisible(i)
+                Exit For
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' After a discount card: every line gets the card's discount for its article group
+    ''' (classEvsazaCard.DajPopustZaKarticu_LINQ, the cash rate) on top of its own, up to the group's
+    ''' upper limit, the way SnimiPotrosackeBodove caps the card rate; the line is computed again.
+    ''' </summary>
+    Private Sub PreracunPopustaNakonUnosaPotrosackeKartice()
+        If GCC.DataSource Is Nothing Then Exit Sub
+        Dim dtPopusti As DataTable = classEvsazaCard.DajPopustZaKarticu_LINQ(myKontakt.grupaKartice, 0, GetKasa.Skladiste)
+        If dtPopusti Is Nothing OrElse dtPopusti.Rows.Count = 0 Then Exit Sub
+        dtPopusti.PrimaryKey = New DataColumn() {dtPopusti.Columns("MKA_GRUPAARTIKALA")}
+        For Each dr As DataRow In CType(GCC.DataSource, DataTable).Rows
+            Dim drMKA As DataRow = dtPopusti.Rows.Find(dr("ART_GRUPA"))
+            If drMKA Is Nothing Then Continue For
+            Dim stariPopust As Decimal = NullToNula(dr("RMS_POPUSTPOS"))
+            Dim stopa As Decimal = Math.Min(NullToNula(drMKA("MKA_CASH")), Math.Max(0D, NullToNula(drMKA("MKA_GORNJILIMIT")) - stariPopust))
+            If stopa = 0 Then Continue For
+            Dim sta As New classRMSta
+            sta.P03_RMS_SIFRA = dr("RMS_SIFRA")
+            sta.P05_RMS_IZLAZ = dr("RMS_IZLAZ")
+            sta.P09_RMS_NC = dr("RMS_NC")
+            sta.F10_RMS_MARZAPOS = 0
+            sta.P10_RMS_MARZA = 0
+            sta.P11_RMS_VPC = dr("RMS_VPC")
+            sta.P12_RMS_MPC = dr("RMS_MPC")
+            sta.P13_RMS_POPUSTPOS = stariPopust + stopa
+            sta.P14_RMS_POPUSTV = 0
+            sta.P18_RMS_POREZPOS = dr("RMS_POREZPOS")
+            sta.PreracunFaktSta("ceMPC", drSkladPOS("POS_VRSTA_SKLADISTA"), 0, 0)
+            dr("RMS_POPUSTPOS") = FMDec(sta.P13_RMS_POPUSTPOS, 2)
+            dr("RMS_POPUSTOPIS") = "Kartica+Ne+Ne+Ne"
+            dr("RMS_POPUSTRACUNICA") = String.Format("{0}+{1}+{1}+{1}", FormatNumber(sta.P13_RMS_POPUSTPOS, 2), FormatNumber(0, 2))
+            dr("RMS_IZLAZNV") = FMDec(sta.P25_RMS_IZLAZNV, 2)
+            dr("RMS_IZLAZMARZAV") = FMDec(sta.P26_RMS_IZLAZMARZAV, 2)
+            dr("RMS_IZLAZVPV") = FMDec(sta.P27_RMS_IZLAZVPV, 2)
+            dr("RMS_IZLAZPOREZV") = FMDec(sta.P28_RMS_IZLAZPOREZV, 2)
+            dr("RMS_IZLAZMPV") = FMDec(sta.P29_RMS_IZLAZMPV, 2)
+            sta.Dispose()
+        Next
+        GCC.RefreshDataSource()
+        PostaviIznos(FMDec(CDec(colRMS_IZLAZMPV.SummaryItem.SummaryValue.ToString), 2))
+    End Sub
+
+    ''' <summary>
+    ''' Raised when a payment amount of the payment panel is left (and called for the points
+    ''' payment): sums the amounts of the panel and shows what is to be given back.
+    ''' </summary>
+    Private Sub Uplate_Validated(sender As Object, e As EventArgs)
+        Dim uplaceno As Decimal = 0
+        For Each ctl As Control In ControlContainer4.Controls
+            If TypeOf ctl Is DevExpress.XtraEditors.CalcEdit Then uplaceno += NullToNula(CType(ctl, DevExpress.XtraEditors.CalcEdit).EditValue)
+        Next
+        Dim kusur As Decimal = uplaceno - CDec(colRMS_IZLAZMPV.SummaryItem.SummaryValue.ToString)
+        lblKusur.Text = "Za vratiti: " & FormatNumber(kusur, 2)
+        lblKusur.Visible = True
+    End Sub
+
+    ''' <summary>Payments of credit invoices at the till (POSUplateForm, for the till's store).</summary>
+    Private Sub UplateKredita()
+        If gOnlineOffLine <> 1 Then
+            OpcijaNijeDostupnaUOffLine()
+            Exit Sub
+        End If
+        Using frmUplate As New POSUplateForm With {.mySkladID = GetKasa.Skladiste}
+            frmUplate.ShowDialog(Me)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The receipts of this shift of the till that were made in non-fiscal mode (no BF), as the
+    ''' documents FaktureZbirnoPrintForm prints, in the columns FaktureForm.PripremiDTKnjizenja gives it.
+    ''' </summary>
+    Private Function PripremiDTKnjizenja() As DataTable
+        Dim DtLocal As New DataTable
+        For Each k As String() In {({"ID", "Int32"}), ({"DOK", "String"}), ({"DATDOK", "DateTime"}), ({"PARTNER", "String"}), ({"PARTNERNAZIV", "String"}),
+                                   ({"SKLADISTE1", "Int16"}), ({"SKLADISTE2", "Int16"}), ({"OTACID_BF", "String"}), ({"POS_KASA", "Int16"})}
+            DtLocal.Columns.Add(k(0), Type.GetType("System." & k(1)))
+        Next
+        Dim ds As DataSet = classPOSKasa.POS_PregledSmjeneTouch(GetKasa.Skladiste, GetKasa.Kasa, CShort(gPOSSmjena), False)
+        If ds IsNot Nothing AndAlso ds.Tables.Count > 0 Then
+            For Each drZ As DataRow In ds.Tables(0).Rows
+                If Not String.IsNullOrWhiteSpace(NullToPrazno(drZ("RMZ_BF"))) Then Continue For
+                Dim drP As DataRow = classPartneri.cachePartneri.Rows.Find(drZ("RMZ_PARTNER"))
+                DtLocal.Rows.Add(drZ("RMZ_ID"), drZ("RMZ_DOK"), drZ("RMZ_DATDOK"), drZ("RMZ_PARTNER"), If(drP Is Nothing, "", drP("P_NAZIV")),
+                                 GetKasa.Skladiste, 0, "", GetKasa.Kasa)
+            Next
+        End If
+        DtLocal.AcceptChanges()
+        Return DtLocal
+    End Function
+
+    ''' <summary>Saves the layout of the receipt grid and the size and place of the till window.</summary>
+    Private Sub SaveUserSettings()
+        gView.ClearColumnsFilter()
+        gView.SaveLayoutToXml(putDoXML)
+        Dim MySetting As New classUserSettings(GetUser.UserID, Name.ToString) With {.SettingName = "Size", .Value1 = Me.ClientSize.Width, .Value2 = Me.ClientSize.Height}
+        GetUser.UserSettings.Save(MySetting, GetUser.UserID & "|" & Name.ToString & "|" & "Size")
+        MySetting = New classUserSettings(GetUser.UserID, Name.ToString) With {.SettingName = "Location", .Value1 = Me.Location.X, .Value2 = Me.Location.Y}
+        GetUser.UserSettings.Save(MySetting, GetUser.UserID & "|" & Name.ToString & "|" & "Location")
+    End Sub
+
+    ''' <summary>Removes the saved grid layout and closes the till, which opens again with the designer's.</summary>
+    Private Sub DeleteUserSettings()
+        If System.IO.File.Exists(putDoXML) Then
+            System.IO.File.Delete(putDoXML)
+            Me.Close()
+        End If
+    End Sub
+
+#End Region
+
+#Region "Callbacks"
+
+    ''' <summary>
+    ''' The available stock of the article, handed back on the form's thread by classPOSKasa
+    ''' (RaspolozivostArtiklaAsync); it also releases the wait of txtSifra_Validated.
+    ''' </summary>
+    Friend Sub PrikazRaspoloziveKolicineCallBack(ByVal raspolozivo As Decimal)
+        lblRaspolozivo.Text = FormatNumber(raspolozivo, gK)
+        bDonioRasolozivost = True
+    End Sub
+
+    ''' <summary>
+    ''' The pump totals that classPumpePOS reads for a shift cut or a daily report, one message at a
+    ''' time on the form's thread: INITP starts, WORKP/WRKCK lines add to sTotaliTekst, END prints
+    ''' the totals as non-fiscal text and finishes what the cut or the report left to the thread
+    ''' (closing the till, or asking to close the program), ERROR: stops with its message.
+    ''' </summary>
+    Friend Sub PumpeTotaliMsg(ByVal Pumpa As Short, ByVal Pistolj As Short, ByVal SifraGoriva As String, ByVal Total As Decimal, ByVal msg As String)
+        If msg.StartsWith("INITP") Then
+            sTotaliTekst = ""
+        ElseIf msg.StartsWith("WORKP") Then
+            sTotaliTekst &= msg.Substring(5) & Environment.NewLine
+        ElseIf msg.StartsWith("WRKCK") Then
+            sTotaliTekst &= msg.Substring(5)
+        ElseIf msg.StartsWith("ERROR:") Then
+            ZatvoriProgresFormu()
+            SetHourGlass(False)
+            WarningMessage(msg.Substring(6))
+        ElseIf msg.StartsWith("END") Then
+            ZatvoriProgresFormu()
+            SetHourGlass(False)
+            zadnjaPorukaSaTotala = sTotaliTekst
+            vrijemeIzvlacenjaTotala = Now
+            If Not String.IsNullOrWhiteSpace(sTotaliTekst) Then
+                If FiskVrstaG = FiskalniPrinter.ERP Then
+                    PrintPumpeTotali_ERP(sTotaliTekst)
+                Else
+                    PrintNefiskalnogTeksta(sTotaliTekst)
+                End If
+            End If
+            If bTotaliNaPocetkuSmjena = 2 Then
+                ShowYesNo("Da li želite zatvoriti program sada?", "", "lorneTra EDI", False)
+                If gYesNo <> 0 Then
+                    Application.Exit()
+                    End
+                End If
+            End If
+            Me.Close()
+        End If
+    End Sub
+
+#End Region
+
+#Region "Progres"
+
+    ''' <summary>Shows a progress window with tekst while the till waits (the pump totals).</summary>
+    Private Sub PrikaziProgresFormu(ByVal tekst As String)
+        fPomForm = New PomocnaShowForm(tekst)
+        fPomForm.Show()
+        fPomForm.BringToFront()
+        System.Threading.Thread.Sleep(20)
+        Application.DoEvents()
+    End Sub
+
+    Private Sub ZatvoriProgresFormu()
+        If fPomForm IsNot Nothing Then
+            fPomForm.Close()
+            fPomForm = Nothing
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Shows the exchange progress window with tekst, owned by the till (or beside it in the MDI
+    ''' shell); from another thread through Invoke.
+    ''' </summary>
+    Private Sub PrikaziProgres2Formu(ByVal tekst As String)
+        If Me.InvokeRequired Then
+            Me.Invoke(New ProgresTekstDelegat(AddressOf PrikaziProgres2Formu), tekst)
+            Exit Sub
+        End If
+        fPom2Form = New PomocnaShow2Form
+        fPom2Form.SetCaption("Sinhronizacija")
+        fPom2Form.SetDescription(tekst)
+        If Me.MdiParent IsNot Nothing Then
+            fPom2Form.MdiParent = Me.MdiParent
+            fPom2Form.Show()
+        Else
+            fPom2Form.Show(Me)
+        End If
+        fPom2Form.BringToFront()
+        Application.DoEvents()
+    End Sub
+
+    Private Sub ZatvoriProgres2Formu()
+        If fPom2Form Is Nothing Then Exit Sub
+        If fPom2Form.InvokeRequired Then
+            fPom2Form.Invoke(New MethodInvoker(AddressOf ZatvoriProgres2Formu))
+            Exit Sub
+        End If
+        fPom2Form.Close()
+        fPom2Form = Nothing
+    End Sub
+
+#End Region
+
+#Region "Fiskalni uredjaji: test i dnevni izvjestaj"
+
+    ''' <summary>
+    ''' The test prints of the fiscal devices: NEFISKALNITEST as non-fiscal text through the till's
+    ''' own Printnefiskalni_X; HCP through its TEST command and RS-API through a direct print, as
+    ''' FiskalnePostavkeForm tests them. F-Link and FIS-Link print no non-fiscal text.
+    ''' </summary>
+    Private Sub Test_TRING()
+        PrintNefiskalni_TRING(NEFISKALNITEST)
+    End Sub
+
+    Private Sub Test_NSC()
+        PrintNefiskalni_NSC(NEFISKALNITEST)
+    End Sub
+
+    Private Sub Test_PELDETIXTremol()
+        PrintNefiskalni_PELDETIX(NEFISKALNITEST)
+    End Sub
+
+    Private Sub Test_ERP()
+        PrintNefiskalni_ERP(NEFISKALNITEST)
+    End Sub
+
+    Private Sub Test_Config()
+        PrintNefiskalni_Config(NEFISKALNITEST)
+    End Sub
+
+    Private Sub Test_HCP()
+        cHCP = New classHCPxml("TEST", Nothing, gDTFikalni.Rows(0).Item("outfolder"))
+        cHCP.Dispose()
+    End Sub
+
+    Private Sub Test_FLINK()
+        PrintNefiskalnogTeksta(NEFISKALNITEST)
+    End Sub
+
+    Private Sub Test_FISLINK()
+        PrintNefiskalnogTeksta(NEFISKALNITEST)
+    End Sub
+
+    Private Sub Test_RSAPI()
+        Dim sErr As String = ""
+        cRSAPI = New classRSAPI(FiskOutG, FiskInG, apiRSToken, FiskPeldetixModelG)
+        cRSAPI.DirektnaStampa(New List(Of String)(Enumerable.Repeat(NEFISKALNITEST, 4)), sErr)
+        If sErr <> "" Then ErrorMessage(sErr)
+    End Sub
+
+    ''' <summary>
+    ''' The daily (Z) reports of the fiscal devices, through the same device classes and commands as
+    ''' the shift cuts (PresjekStanja_X) and FiskalnePostavkeForm's daily reports.
+    ''' </summary>
+    Private Sub DnevniIzvjestaj_TRING()
+        Dim strMSG As String = "", tmpStream As IO.Stream = Nothing
+        cTring = New classTringXML(gDTFikalni.Rows(0).Item("outfolder"), gDTFikalni.Rows(0).Item("infolder"))
+        tmpStream = cTring.stampatidnevniizvjestaj()
+        cTring.PosaljiServeru(tmpStream, strMSG)
+        If Not String.IsNullOrEmpty(strMSG) Then ErrorMessage("Došlo je do greške prilikom štampanja dnevnog izvještaja (Z)." & vbCrLf & strMSG)
+        If tmpStream IsNot Nothing Then tmpStream.Dispose()
+        cTring.Dispose()
+    End Sub
+
+    Private Sub DnevniIzvjestaj_NSC()
+        Dim Greska As String = String.Empty
+        cNSC = New classNSCtxt
+        ' Mode 0 is the daily report; PresjekStanja_NSC sends 2.
+        cNSC.Dnevni_ili_PresjekStanja(gDTFikalni.Rows(0).Item("outfolder"), 0, Greska)
+        cNSC.Dispose()
+        If Greska <> "" Then ErrorMessage(Greska)
+    End Sub
+
+    Private Sub DnevniIzvjestaj_Config()
+        Dim Greska As String = String.Empty
+        cCONFIG = New classConfig
+        cCONFIG.Dnevni_ili_PresjekStanja(gDTFikalni.Rows(0).Item("outfolder"), 0, Greska)
+        cCONFIG.Dispose()
+        If Greska <> "" Then ErrorMessage(Greska)
+    End Sub
+
+    Private Sub DnevniIzvjestaj_PELDETIX()
+        cPELDETIX = New classPeldetixXML(gDTFikalni.Rows(0).Item("outfolder"))
+        cPELDETIX.NulDnevni()
+        cPELDETIX.Dispose()
+    End Sub
+
+    Private Sub DnevniIzvjestaj_ERP()
+        Dim strErr As String = String.Empty
+        cERP = New classERPTXT
+        cERP.DnevniIzvjestaj(gDTFikalni.Rows(0).Item("outfolder"), strErr)
+        cERP.Dispose()
+        If strErr <> "" Then ErrorMessage(strErr)
+    End Sub
+
+    Private Sub DnevniIzvjestaj_HCP()
+        cHCP = New classHCPxml("Z", Nothing, gDTFikalni.Rows(0).Item("outfolder"))
+        cHCP.Dispose()
+    End Sub
+
+    Private Sub DnevniIzvjestaj_FLINK()
+        Dim Msg As String = String.Empty
+        Call SlanjeKomande_FLink("E,1,______,_,__;DNEVNI IZVJESTAJ;F-Link Primjer doo.;", "Z,1,______,_,__;", Msg)
+    End Sub
+
+    Private Sub DnevniIzvjestaj_FISLINK()
+        Dim Msg_r As String = String.Empty
+        Call SlanjeKomande_Metalink("90", "140", Msg_r)
+    End Sub
+
+    ''' <summary>
+    ''' The shift report of a plain-text (DOS) printer: the shift's turnover as the service gives it
+    ''' for DOS printers (POS_PrometSmjene_DOS, summed), or the local SQL turnover, under the store's
+    ''' name, written to FiskOutG the way PrintRacuna_DOS writes a receipt. SamoPresjek marks the
+    ''' shift cut (X), which PresjekStanja_DOS prints through this routine.
+    ''' </summary>
+    Private Sub DnevniIzvjestaj_DOS(ByVal SamoPresjek As Boolean)
+        Dim sb As New System.Text.StringBuilder
+        sb.AppendLine(NullToPrazno(drProdavnica.Item("SKL_NAZIV")))
+        sb.AppendLine(If(SamoPresjek, "PRESJEK STANJA (X)", "DNEVNI IZVJEŠTAJ (Z)"))
+        sb.AppendLine(Now)
+        sb.AppendLine("Kasa: " & GetKasa().Kasa & "  Smjena: " & gPOSSmjena)
+        sb.AppendLine(New String("="c, prniBrojKaraktera))
+        If POSKasaLokalniSQL Then
+            sb.AppendLine("Promet: " & FormatNumber(classPOSKasa.POS_PrometSmjene_LokalniSQL(GetKasa.Skladiste, GetKasa.Kasa, gPOSSmjena), 2))
+        Else
+            Dim ds As DataSet = classPOSKasa.POS_PrometSmjene_DOS(0, GetKasa.Skladiste, GetKasa.Kasa, gPOSSmjena)
+            For Each dt As DataTable In ds.Tables
+                For Each dr As DataRow In dt.Rows
+                    For Each dc As DataColumn In dt.Columns
+                        sb.AppendLine(dc.ColumnName & ": " & NullToPrazno(dr(dc)))
+                    Next
+                    sb.AppendLine(New String("-"c, prniBrojKaraktera))
+                Next
+            Next
+        End If
+        sb.AppendLine("Operater: " & GetUser().Ime & " " & GetUser().Prezime)
+        For lcf As Integer = 0 To prniBrojLinijaDoCut
+            sb.AppendLine()
+        Next
+        Dim fName As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(fName, XYFisk(sb.ToString, True))
+        Try
+            IO.File.Copy(fName, FiskOutG, True)
+            IO.File.Delete(fName)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Hands an F-Link command file (Komande.INP) to the device's folder through
+    ''' FiskalnePostavkeForm, which writes it for the folder set in txtOUT.
+    ''' </summary>
+    Friend Sub SlanjeKomande_FLink(ByVal par1 As String, ByVal par2 As String, Optional ByRef OdgovorFajl As String = "")
+        Using frmFiskalne As New FiskalnePostavkeForm
+            frmFiskalne.txtOUT.Text = FiskOutG
+            frmFiskalne.SlanjeKomande_FLink(par1, par2, OdgovorFajl)
+        End Using
+    End Sub
+
+    ''' <summary>Hands a FIS-Link (Metalink) command file to the device's folder the same way.</summary>
+    Friend Sub SlanjeKomande_Metalink(ByVal par1 As String, ByVal par2 As String, Optional ByRef OdgovorFajl As String = "")
+        Using frmFiskalne As New FiskalnePostavkeForm
+            frmFiskalne.txtOUT.Text = FiskOutG
+            frmFiskalne.SlanjeKomande_Metalink(par1, par2, OdgovorFajl)
+        End Using
+    End Sub
+
+#End Region
 
 End Class
