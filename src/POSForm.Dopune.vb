@@ -111,18 +111,7 @@ Partial Public Class POSForm
             Next
         End If
 
-        Dim sta As New classRMSta
-        sta.P03_RMS_SIFRA = myArtikalStruktura.Sifra
-        sta.P05_RMS_IZLAZ = kolicina
-        sta.P09_RMS_NC = myArtikalStruktura.NC
-        sta.F10_RMS_MARZAPOS = 0
-        sta.P10_RMS_MARZA = 0
-        sta.P11_RMS_VPC = myArtikalStruktura.VPC
-        sta.P12_RMS_MPC = myArtikalStruktura.MPC
-        sta.P13_RMS_POPUSTPOS = popust
-        sta.P14_RMS_POPUSTV = 0
-        sta.P18_RMS_POREZPOS = CDec(myArtikalStruktura.PorezPos)
-        sta.PreracunFaktSta("ceMPC", drSkladPOS("POS_VRSTA_SKLADISTA"), 0, 0)
+        Dim sta As classRMSta = IzracunajStavku(myArtikalStruktura.Sifra, kolicina, myArtikalStruktura.NC, myArtikalStruktura.VPC, myArtikalStruktura.MPC, popust, CDec(myArtikalStruktura.PorezPos))
 
         If drStavka Is Nothing Then
             drStavka = dtRacun.NewRow
@@ -155,12 +144,7 @@ Partial Public Class POSForm
         drStavka("RMS_MPC") = FMDec(sta.P12_RMS_MPC, 2)
         drStavka("RMS_POPUSTPOS") = FMDec(sta.P13_RMS_POPUSTPOS, 2)
         drStavka("RMS_POPUSTV") = FMDec(sta.P14_RMS_POPUSTV, 2)
-        drStavka("RMS_IZLAZNV") = FMDec(sta.P25_RMS_IZLAZNV, 2)
-        drStavka("RMS_IZLAZMARZAV") = FMDec(sta.P26_RMS_IZLAZMARZAV, 2)
-        drStavka("RMS_IZLAZVPV") = FMDec(sta.P27_RMS_IZLAZVPV, 2)
-        drStavka("RMS_IZLAZPOREZV") = FMDec(sta.P28_RMS_IZLAZPOREZV, 2)
-        drStavka("RMS_IZLAZMPV") = FMDec(sta.P29_RMS_IZLAZMPV, 2)
-        sta.Dispose()
+        UpisiVrijednostiStavke(drStavka, sta)
 
         GCC.RefreshDataSource()
         PostaviIznos(FMDec(CDec(colRMS_IZLAZMPV.SummaryItem.SummaryValue.ToString), 2))
@@ -176,6 +160,37 @@ Partial Public Class POSForm
         myArtikalStruktura = Nothing
         txtSifra.Focus()
         txtSifra.SelectAll()
+    End Sub
+
+    ''' <summary>
+    ''' One receipt line computed by classRMSta from the retail price (as the coupon and the touch
+    ''' till compute it): margin and discount amount 0, so the percent discount drives the values.
+    ''' The caller disposes it (UpisiVrijednostiStavke does).
+    ''' </summary>
+    Private Function IzracunajStavku(ByVal Sifra As String, ByVal Kolicina As Decimal, ByVal NC As Decimal, ByVal VPC As Decimal, ByVal MPC As Decimal, ByVal Popust As Decimal, ByVal PorezPos As Decimal) As classRMSta
+        Dim sta As New classRMSta
+        sta.P03_RMS_SIFRA = Sifra
+        sta.P05_RMS_IZLAZ = Kolicina
+        sta.P09_RMS_NC = NC
+        sta.F10_RMS_MARZAPOS = 0
+        sta.P10_RMS_MARZA = 0
+        sta.P11_RMS_VPC = VPC
+        sta.P12_RMS_MPC = MPC
+        sta.P13_RMS_POPUSTPOS = Popust
+        sta.P14_RMS_POPUSTV = 0
+        sta.P18_RMS_POREZPOS = PorezPos
+        sta.PreracunFaktSta("ceMPC", drSkladPOS("POS_VRSTA_SKLADISTA"), 0, 0)
+        Return sta
+    End Function
+
+    ''' <summary>Writes the line values of a computed line into the receipt row and disposes the line.</summary>
+    Private Sub UpisiVrijednostiStavke(ByVal dr As DataRow, ByVal sta As classRMSta)
+        dr("RMS_IZLAZNV") = FMDec(sta.P25_RMS_IZLAZNV, 2)
+        dr("RMS_IZLAZMARZAV") = FMDec(sta.P26_RMS_IZLAZMARZAV, 2)
+        dr("RMS_IZLAZVPV") = FMDec(sta.P27_RMS_IZLAZVPV, 2)
+        dr("RMS_IZLAZPOREZV") = FMDec(sta.P28_RMS_IZLAZPOREZV, 2)
+        dr("RMS_IZLAZMPV") = FMDec(sta.P29_RMS_IZLAZMPV, 2)
+        sta.Dispose()
     End Sub
 
     ''' <summary>
@@ -258,27 +273,11 @@ Partial Public Class POSForm
             Dim stariPopust As Decimal = NullToNula(dr("RMS_POPUSTPOS"))
             Dim stopa As Decimal = Math.Min(NullToNula(drMKA("MKA_CASH")), Math.Max(0D, NullToNula(drMKA("MKA_GORNJILIMIT")) - stariPopust))
             If stopa = 0 Then Continue For
-            Dim sta As New classRMSta
-            sta.P03_RMS_SIFRA = dr("RMS_SIFRA")
-            sta.P05_RMS_IZLAZ = dr("RMS_IZLAZ")
-            sta.P09_RMS_NC = dr("RMS_NC")
-            sta.F10_RMS_MARZAPOS = 0
-            sta.P10_RMS_MARZA = 0
-            sta.P11_RMS_VPC = dr("RMS_VPC")
-            sta.P12_RMS_MPC = dr("RMS_MPC")
-            sta.P13_RMS_POPUSTPOS = stariPopust + stopa
-            sta.P14_RMS_POPUSTV = 0
-            sta.P18_RMS_POREZPOS = dr("RMS_POREZPOS")
-            sta.PreracunFaktSta("ceMPC", drSkladPOS("POS_VRSTA_SKLADISTA"), 0, 0)
+            Dim sta As classRMSta = IzracunajStavku(dr("RMS_SIFRA"), dr("RMS_IZLAZ"), dr("RMS_NC"), dr("RMS_VPC"), dr("RMS_MPC"), stariPopust + stopa, dr("RMS_POREZPOS"))
             dr("RMS_POPUSTPOS") = FMDec(sta.P13_RMS_POPUSTPOS, 2)
             dr("RMS_POPUSTOPIS") = "Kartica+Ne+Ne+Ne"
             dr("RMS_POPUSTRACUNICA") = String.Format("{0}+{1}+{1}+{1}", FormatNumber(sta.P13_RMS_POPUSTPOS, 2), FormatNumber(0, 2))
-            dr("RMS_IZLAZNV") = FMDec(sta.P25_RMS_IZLAZNV, 2)
-            dr("RMS_IZLAZMARZAV") = FMDec(sta.P26_RMS_IZLAZMARZAV, 2)
-            dr("RMS_IZLAZVPV") = FMDec(sta.P27_RMS_IZLAZVPV, 2)
-            dr("RMS_IZLAZPOREZV") = FMDec(sta.P28_RMS_IZLAZPOREZV, 2)
-            dr("RMS_IZLAZMPV") = FMDec(sta.P29_RMS_IZLAZMPV, 2)
-            sta.Dispose()
+            UpisiVrijednostiStavke(dr, sta)
         Next
         GCC.RefreshDataSource()
         PostaviIznos(FMDec(CDec(colRMS_IZLAZMPV.SummaryItem.SummaryValue.ToString), 2))
@@ -606,22 +605,27 @@ Partial Public Class POSForm
 
     ''' <summary>
     ''' Hands an F-Link command file (Komande.INP) to the device's folder through
-    ''' FiskalnePostavkeForm, which writes it for the folder set in txtOUT.
+    ''' FiskalnePostavkeForm, which writes it for the folder set in its txtOUT.
     ''' </summary>
     Friend Sub SlanjeKomande_FLink(ByVal par1 As String, ByVal par2 As String, Optional ByRef OdgovorFajl As String = "")
-        Using frmFiskalne As New FiskalnePostavkeForm
-            frmFiskalne.txtOUT.Text = FiskOutG
+        Using frmFiskalne As FiskalnePostavkeForm = FiskalnePostavkeZaUredjaj()
             frmFiskalne.SlanjeKomande_FLink(par1, par2, OdgovorFajl)
         End Using
     End Sub
 
     ''' <summary>Hands a FIS-Link (Metalink) command file to the device's folder the same way.</summary>
     Friend Sub SlanjeKomande_Metalink(ByVal par1 As String, ByVal par2 As String, Optional ByRef OdgovorFajl As String = "")
-        Using frmFiskalne As New FiskalnePostavkeForm
-            frmFiskalne.txtOUT.Text = FiskOutG
+        Using frmFiskalne As FiskalnePostavkeForm = FiskalnePostavkeZaUredjaj()
             frmFiskalne.SlanjeKomande_Metalink(par1, par2, OdgovorFajl)
         End Using
     End Sub
+
+    ''' <summary>The fiscal settings form (not shown) with the till's device folder FiskOutG as its out folder.</summary>
+    Private Function FiskalnePostavkeZaUredjaj() As FiskalnePostavkeForm
+        Dim frmFiskalne As New FiskalnePostavkeForm
+        frmFiskalne.txtOUT.Text = FiskOutG
+        Return frmFiskalne
+    End Function
 
 #End Region
 
