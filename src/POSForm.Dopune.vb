@@ -15,6 +15,10 @@ Partial Public Class POSForm
     ''' <summary>True when the till is opened full-screen (POSKasaPuniEkran) rather than as an MDI child.</summary>
     Private mojPuniEkran As Boolean
 
+    ''' <summary>The progress windows of the till (the pump totals, the exchange of receipts).</summary>
+    Private fPomForm As PomocnaShowForm
+    Private fPom2Form As PomocnaShow2Form
+
     Public Sub New(ByVal PuniEkran As Boolean)
         InitializeComponent()
         mojPuniEkran = PuniEkran
@@ -69,12 +73,6 @@ Partial Public Class POSForm
     Private Sub BindOsnovniGrid()
         GCC.DataSource = classRMOffLine.cachoRM.Tables("tblRMSta").Clone()
     End Sub
-
-
-    ''' <summary>The progress windows of the till (the pump totals, the exchange of receipts).</summary>
-    Private fPomForm As PomocnaShowForm
-    Private fPom2Form As PomocnaShow2Form
-    Private Delegate Sub ProgresTekstDelegat(ByVal tekst As String)
 
 #Region "Unos stavki"
 
@@ -428,7 +426,7 @@ Partial Public Class POSForm
     ''' </summary>
     Private Sub PrikaziProgres2Formu(ByVal tekst As String)
         If Me.InvokeRequired Then
-            Me.Invoke(New ProgresTekstDelegat(AddressOf PrikaziProgres2Formu), tekst)
+            Me.Invoke(New AccessFormMarshalDelegate(AddressOf PrikaziProgres2Formu), tekst)
             Exit Sub
         End If
         fPom2Form = New PomocnaShow2Form

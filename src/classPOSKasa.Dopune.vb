@@ -69,9 +69,7 @@ Partial Public Class classPOSKasa
     ''' </summary>
     Friend Shared Function ReklamiraniRacunPoBFu_LokalniSQL(ByVal BF As String, ByVal Skladiste As Short, ByVal Kasa As Short, ByRef sPoruka As String, ByRef OPAID As Long) As DataTable
         Dim sqlWhere As String = "WHERE dbo.tblRMZag.RMZ_BF = @BF AND dbo.tblRMZag.RMZ_SKLADISTE = @Skladiste AND dbo.tblRMZag.RMZ_POS_KASA = @Kasa "
-        Dim dt As DataTable = StavkeRacuna_LokalniSQL(sqlWhere, sPoruka, New SqlClient.SqlParameter("@BF", BF), New SqlClient.SqlParameter("@Skladiste", Skladiste), New SqlClient.SqlParameter("@Kasa", Kasa))
-        If String.IsNullOrEmpty(sPoruka) AndAlso dt.Rows.Count = 0 Then sPoruka = "Ne postoji fiskalni račun " & BF & " na ovoj kasi!"
-        Return dt
+        Return StavkeRacuna_LokalniSQL(sqlWhere, sPoruka, New SqlClient.SqlParameter("@BF", BF), New SqlClient.SqlParameter("@Skladiste", Skladiste), New SqlClient.SqlParameter("@Kasa", Kasa))
     End Function
 
     ''' <summary>
@@ -85,7 +83,6 @@ Partial Public Class classPOSKasa
         Dim dt As DataTable = StavkeRacuna_LokalniSQL(sqlWhere, sMsg, New SqlClient.SqlParameter("@Dok", Dok), New SqlClient.SqlParameter("@Skladiste", Skladiste), New SqlClient.SqlParameter("@Godina", Date.Now.Year),
                                                      New SqlClient.SqlParameter("@VD1", CShort(VrsteDokumenata.MaloprodajniPredracuni)), New SqlClient.SqlParameter("@VD2", CShort(VrsteDokumenata.ProizvodniPredracuni)),
                                                      New SqlClient.SqlParameter("@VD3", CShort(VrsteDokumenata.VeleprodajniPredracuni)))
-        If String.IsNullOrEmpty(sMsg) AndAlso dt.Rows.Count = 0 Then sMsg = "Ne postoji predračun " & Dok & "!"
         ds.Tables.Add(dt)
         Return ds
     End Function
