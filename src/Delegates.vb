@@ -240,6 +240,29 @@ Public Enum VrsteDokumenata As Int16
     'aggregates
     PoslovniProstori = 98
     UgovoriReal = 99
+    ''' <summary>
+    ''' Kinds the screens name but no service number, literal or other enum gives: numbered
+    ''' above the warehouse kinds so that no existing kind takes their branches.
+    ''' </summary>
+    Servisni_nalog = 101
+    Servisni_nalog_u_popravku = 102
+    Servisni_nalog_zatvoren = 103
+    Ponude = 111
+    Narudzbe = 112
+    Narudzbe_zatvorene = 113
+    Otpremnici = 121
+    OtpremniciUsluga = 122
+    OtpremniciMaloprodaja = 123
+    Predracuni = 131
+    RadniNalogInterni4 = 141
+    RadniNalogInterniZavrseno = 142
+    RadniNalogInterniZavrseno4 = 143
+    ''' <summary>
+    ''' The service reports UpitnaDatumiForm opens (its myPosiljalac): 1005 and 1006 are the free
+    ''' numbers between its report senders 1001-1004 and 1007.
+    ''' </summary>
+    CarReportPeriodicni = 1005
+    CarReportKontrolni = 1006
 
 
 End Enum

@@ -385,7 +385,7 @@ Partial Public Class FaktureSchedule
         ' local copy, not the control.
         wVD = cboSifra.EditValue
         clAsync = New classTemplAsync(Me, "Zag")
-        populateThread = New Thread(Sub() clAsync.PopulateGridZag(wVD))
+        populateThread = New Thread(Sub() clAsync.PopulateGridZaglavlja(_Konto, wVD))
         populateThread.IsBackground = True
         populateThread.Name = "PopulateGridZag"
         populateThread.Start()

@@ -258,7 +258,7 @@ Partial Public Class KalkulacijeForm
             If populateThread.IsAlive Then populateThread.Abort()
         End If
         clAsync = New classRMAsync(Me, Name, "Zag")
-        populateThread = New Threading.Thread(Sub() clAsync.PopulateGridRMZP(tipOznake, prvaGodina, drugaGodina))
+        populateThread = New Threading.Thread(Sub() clAsync.PopulateGridZaglavlja(1, _Konto, vrstaDokumenta, tipOznake, drugaGodina, prvaGodina))
         populateThread.IsBackground = True
         populateThread.Name = "PopulateGridZag"
         populateThread.Start()

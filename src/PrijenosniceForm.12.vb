@@ -425,7 +425,7 @@ Partial Public Class PrijenosniceForm
             Dim myKontrol As New classRMZag(Me, "Zavisni", Me.Name)
             ' The lambda captures zaOtacID, so the thread loads the document given at call time
             ' even if focus moves later.
-            zavisniThread = New System.Threading.Thread(Sub() myKontrol.PopuniGCZavisni(zaOtacID))
+            zavisniThread = New System.Threading.Thread(Sub() myKontrol.PopulateZavisneTroskoveKalk_Pri(zaOtacID))
 
             ' A background thread does not keep the process alive once the foreground threads have
             ' ended.

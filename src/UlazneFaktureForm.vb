@@ -413,7 +413,7 @@ Partial Public Class UlazneFaktureForm
 
         clAsync = New classRMAsync(Me, MyBase.Name, "Zag")
 
-        populateThread = New Threading.Thread(AddressOf clAsync.PopulateGridRMZag)
+        populateThread = New Threading.Thread(Sub() clAsync.PopulateGridZaglavlja(101, 1, 61, foX, fooDODGOD, fooGOD))
         ' A background thread does not keep the process alive after the form and application
         ' close.
         populateThread.IsBackground = True

@@ -667,4 +667,158 @@ Partial Public Class classRMZag
 
 #End Region
 
+#Region "Dopune 3"
+
+    ''' <summary>
+    ''' What PopulateGridZagPrekoKlaseThread loads (OstaliForm sets them before the thread runs):
+    ''' the document kind, the period mode (0 journal, 1 month-year, 2 year), the year and the
+    ''' month. Fields, not properties, so the header's column mapping does not see them.
+    ''' </summary>
+    Friend P01_RMS_VD As Short
+    Friend P06_RMS_DDC As Short
+    Friend P10_RMZ_DAT_Datum As Short
+    Friend P13_RMZ_DDC As Short
+
+    ''' <summary>
+    ''' Reads the header ZagID from the service into the properties (by column name, see
+    ''' PopuniSvojstvaIzReda); a service answer is shown, an unknown ID leaves the defaults.
+    ''' </summary>
+    Private Sub Load(ByVal ZagID As Integer)
+        Dim dt As DataTable = Nothing
+        Dim sMessage As String = ""
+        Dim wSVC As CloudRM.CloudRMClient = KlijentRM()
+        Try
+            ' Niz is the list of header ids; xTip 0 asks for headers by their own id.
+            dt = wSVC.LoadZag(gFirmaGUID, ZagID.ToString, 0, sMessage)
+            wSVC.Close()
+            If Not String.IsNullOrWhiteSpace(sMessage) Then ErrorMessage(sMessage)
+            If dt IsNot Nothing AndAlso dt.Rows.Count > 0 Then PopuniSvojstvaIzReda(Me, dt.Rows(0))
+        Catch ex As Exception
+            wSVC.Abort()
+            Call GlobalServiceMessage("classRMZag-LoadZag", ex.ToString)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The "other documents" headers of kind P01_RMS_VD of the warehouse P02_RMZ_SKLADISTE for
+    ''' the period in P06_RMS_DDC (mode), P10_RMZ_DAT_Datum (year) and P13_RMZ_DDC (month), handed
+    ''' to CallClientCallback on ClientForm's thread; runs on a background thread.
+    ''' </summary>
+    Friend Sub PopulateGridZagPrekoKlaseThread()
+        VratiGodine(PopulateGridZagOstali(CStr(P02_RMZ_SKLADISTE), P01_RMS_VD, P06_RMS_DDC, P10_RMZ_DAT_Datum, P13_RMZ_DDC))
+    End Sub
+
+    ''' <summary>
+    ''' Posts the documents in DTKnjizi (ID, DATUM, PARTNER, SKLADISTE) of kind VD to the journal
+    ''' VN/Nalog of DatumNaloga (Knjizenje_Robno); returns the posted documents, sMessage the
+    ''' service's answer (empty when all went well).
+    ''' </summary>
+    Friend Shared Function Knjizi_Robno(ByVal DTKnjizi As DataTable, ByVal VD As VrsteDokumenata, ByVal VN As String, ByVal Nalog As String, ByVal DatumNaloga As Date, ByVal Opis As String,
+                                        ByVal knjiziGK As Boolean, ByVal AzurirajVPCMPC As Boolean, ByVal ZbirnoKnjizenje As Boolean, ByVal IsHotel As Short, ByRef sMessage As String) As DataTable
+        Dim proknjizeno As DataTable = Nothing
+        Dim wSVC As New CloudRM6.CloudRM6Client
+        wSVC.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        wSVC.ClientCredentials.UserName.Password = gAutoLoginPassword
+        wSVC.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudRM6"))
+        Try
+            proknjizeno = wSVC.Knjizenje_Robno(gFirmaGUID, DTKnjizi, CShort(VD), VN, Nalog, DatumNaloga, Opis, 0, 0, knjiziGK, "", AzurirajVPCMPC, ZbirnoKnjizenje, IsHotel, sMessage)
+            wSVC.Close()
+        Catch ex As Exception
+            wSVC.Abort()
+            sMessage = ex.Message
+            Call GlobalServiceMessage("classRMZag-Knjizi_Robno", ex.ToString)
+        End Try
+        Return proknjizeno
+    End Function
+
+    ''' <summary>
+    ''' The number the next invoice of the warehouse and kind gets in that year, from the POS's
+    ''' local database: the highest numeric RMZ_DOK plus one, six digits ("000001" for the first
+    ''' or on error). isFU and RRPrefix are taken as DajMiNoviBrojFakture takes them; the local
+    ''' database holds only the till's goods invoices, so they do not enter the query.
+    ''' </summary>
+    Friend Function DajMiNoviBrojFakture_LokalniSQL_POS(ByVal Skladiste As Short, ByVal Godina As Short, ByVal VD As Short, Optional ByVal isFU As Boolean = False, Optional ByVal RRPrefix As String = "") As String
+        Dim rez1 As String = "000001"
+        Dim cnPos As New SqlClient.SqlConnection(GetDBLokalniPOS())
+        Dim sqlQuery As String
+        sqlQuery = "SET NOCOUNT ON " & vbNewLine
+        sqlQuery = sqlQuery & "SELECT ISNULL(MAX(CAST(RMZ_DOK AS INT)), 0) + 1 FROM dbo.tblRMZag " & vbNewLine
+        sqlQuery = sqlQuery & "WHERE (RMZ_SKLADISTE = @Skladiste) AND (RMZ_VD = @VD) AND (YEAR(RMZ_DATDOK) = @Godina) AND (ISNUMERIC(RMZ_DOK) = 1) " & vbNewLine
+        Dim sqlComm As New SqlClient.SqlCommand(sqlQuery, cnPos)
+        sqlComm.CommandType = CommandType.Text
+        sqlComm.Parameters.Add("@Skladiste", SqlDbType.SmallInt).Value = Skladiste
+        sqlComm.Parameters.Add("@VD", SqlDbType.SmallInt).Value = VD
+        sqlComm.Parameters.Add("@Godina", SqlDbType.Int).Value = Godina
+        Try
+            cnPos.Open()
+            rez1 = CInt(sqlComm.ExecuteScalar()).ToString("000000")
+            sqlComm.Dispose()
+        Catch ex As Exception
+            Call GlobalServiceMessage(Me.GetType().Name + "-" + System.Reflection.MethodInfo.GetCurrentMethod().Name, ex.ToString)
+        Finally
+            If cnPos.State = ConnectionState.Open Then cnPos.Close()
+            cnPos.Dispose()
+        End Try
+        Return rez1
+    End Function
+
+    ''' <summary>Writes the fiscal receipt number the printer gave into the invoice header FazID of the POS's local database.</summary>
+    Friend Shared Sub Faktura_UbaciBF_LokalniSQL_POS(ByVal FazID As Integer, ByVal BF As String)
+        Dim cnPos As New SqlClient.SqlConnection(GetDBLokalniPOS())
+        Dim sqlComm As New SqlClient.SqlCommand("SET NOCOUNT ON " & vbNewLine & "UPDATE dbo.tblRMZag SET RMZ_BF = @BF WHERE (RMZ_ID = @ID) ", cnPos)
+        sqlComm.CommandType = CommandType.Text
+        sqlComm.Parameters.Add("@BF", SqlDbType.NVarChar).Value = BF
+        sqlComm.Parameters.Add("@ID", SqlDbType.Int).Value = FazID
+        Try
+            cnPos.Open()
+            sqlComm.ExecuteNonQuery()
+            sqlComm.Dispose()
+        Catch ex As Exception
+            Call GlobalServiceMessage("classRMZag-Faktura_UbaciBF_LokalniSQL_POS", ex.ToString)
+        Finally
+            If cnPos.State = ConnectionState.Open Then cnPos.Close()
+            cnPos.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Carries the helper documents NizPom ("PZ_ID|bit" pairs) into the document ZagID (0: a new
+    ''' one) of kind VD in the warehouse; returns "" when the service took it, else its refusal
+    ''' or the error. sMessage gets the service's notes.
+    ''' </summary>
+    Friend Shared Function PomDok_Servis(ByVal ZagID As Integer, ByVal VD As Short, ByVal Sklad As Short, ByVal VS As Short, ByVal NizPom As String, ByVal IsNovi As Boolean, ByVal isBrisiStavke As Boolean,
+                                         ByVal isPoBarKodovima As Boolean, ByVal ZagID2 As Integer, ByVal Sklad2 As Integer, ByVal isPotvrdjeno As Boolean, ByRef sMessage As String) As String
+        Dim odgovor As String
+        Dim wSVC As New CloudRMServisi3.CloudRMServisi3Client
+        wSVC.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        wSVC.ClientCredentials.UserName.Password = gAutoLoginPassword
+        wSVC.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudRMServisi3"))
+        Try
+            odgovor = wSVC.PomDok_Servis(gFirmaGUID, ZagID, VD, Sklad, VS, NizPom, IsNovi, isBrisiStavke, isPoBarKodovima, ZagID2, Sklad2, isPotvrdjeno, sMessage)
+            wSVC.Close()
+        Catch ex As Exception
+            wSVC.Abort()
+            odgovor = ex.Message
+            Call GlobalServiceMessage("classRMZag-PomDok_Servis", ex.ToString)
+        End Try
+        If Not String.IsNullOrWhiteSpace(odgovor) Then ErrorMessage(odgovor)
+        Return NullToPrazno(odgovor)
+    End Function
+
+    ''' <summary>The VAT book (KIF) of this header.</summary>
+    Friend Function GetKnjigaKIF() As Short
+        Return P23_RMZ_PDVKNJIGA
+    End Function
+
+    ''' <summary>
+    ''' The lines of tender zaTender for RMNarudzbeKupacaForm, loaded on the calling thread and
+    ''' handed to the form's StavkeTenderaCallback, which keeps them as its dtTenderi.
+    ''' </summary>
+    Friend Sub ListStavkeTendera(ByVal Forma As DevExpress.XtraEditors.XtraForm, ByVal Poziv As String, ByVal Tip As Short, ByVal zaTender As Integer, ByVal Partner As String, ByVal PartnerJIB As String,
+                                 ByVal BrojKonta As Integer, ByVal KnjigaKIF As Short, ByVal dtTenderi As DataTable)
+        StavkeTenderaFormi(zaTender, Poziv)
+    End Sub
+
+#End Region
+
 End Class
