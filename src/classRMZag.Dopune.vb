@@ -805,6 +805,31 @@ Partial Public Class classRMZag
         Return NullToPrazno(odgovor)
     End Function
 
+    ''' <summary>
+    ''' Fills the MRU box with the titles (UG_NASLOV) of the customers' and suppliers' contracts,
+    ''' last used first, each once (CloudRMServisi7 UgovoriKupacaDobav_MRU).
+    ''' </summary>
+    Friend Shared Sub PopulateMRUNaslovaNaUgovorima(ByVal mru As DevExpress.XtraEditors.MRUEdit)
+        Dim wSVC As New CloudRMServisi7.CloudRMServisi7Client
+        wSVC.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        wSVC.ClientCredentials.UserName.Password = gAutoLoginPassword
+        wSVC.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudRMServisi7"))
+        Try
+            Dim ds As DataSet = wSVC.UgovoriKupacaDobav_MRU(gFirmaGUID)
+            wSVC.Close()
+            mru.Properties.Items.Clear()
+            If ds IsNot Nothing AndAlso ds.Tables.Count > 0 AndAlso ds.Tables(0).Columns.Contains("UG_NASLOV") Then
+                For Each r As DataRow In ds.Tables(0).Rows
+                    Dim naslov As String = NullToPrazno(r("UG_NASLOV")).Trim
+                    If naslov <> "" AndAlso Not mru.Properties.Items.Contains(naslov) Then mru.Properties.Items.Add(naslov)
+                Next
+            End If
+        Catch ex As Exception
+            wSVC.Abort()
+            Call GlobalServiceMessage("classRMZag-PopulateMRUNaslovaNaUgovorima", ex.ToString)
+        End Try
+    End Sub
+
     ''' <summary>The VAT book (KIF) of this header.</summary>
     Friend Function GetKnjigaKIF() As Short
         Return P23_RMZ_PDVKNJIGA
