@@ -742,8 +742,9 @@ Partial Public Class classRMZag
         Dim cnPos As New SqlClient.SqlConnection(GetDBLokalniPOS())
         Dim sqlQuery As String
         sqlQuery = "SET NOCOUNT ON " & vbNewLine
-        sqlQuery = sqlQuery & "SELECT ISNULL(MAX(CAST(RMZ_DOK AS INT)), 0) + 1 FROM dbo.tblRMZag " & vbNewLine
-        sqlQuery = sqlQuery & "WHERE (RMZ_SKLADISTE = @Skladiste) AND (RMZ_VD = @VD) AND (YEAR(RMZ_DATDOK) = @Godina) AND (ISNUMERIC(RMZ_DOK) = 1) " & vbNewLine
+        ' Only numbers made of digits count; the CASE keeps the cast away from any other text.
+        sqlQuery = sqlQuery & "SELECT ISNULL(MAX(CASE WHEN RMZ_DOK <> '' AND RMZ_DOK NOT LIKE '%[^0-9]%' THEN CAST(RMZ_DOK AS INT) END), 0) + 1 FROM dbo.tblRMZag " & vbNewLine
+        sqlQuery = sqlQuery & "WHERE (RMZ_SKLADISTE = @Skladiste) AND (RMZ_VD = @VD) AND (YEAR(RMZ_DATDOK) = @Godina) " & vbNewLine
         Dim sqlComm As New SqlClient.SqlCommand(sqlQuery, cnPos)
         sqlComm.CommandType = CommandType.Text
         sqlComm.Parameters.Add("@Skladiste", SqlDbType.SmallInt).Value = Skladiste
