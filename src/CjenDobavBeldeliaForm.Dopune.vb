@@ -1,5 +1,6 @@
 ' Members of CjenDobavBeldeliaForm that its other pieces use but none declares.
 Imports System.IO
+Imports System.Threading
 
 Partial Public Class CjenDobavBeldeliaForm
 
@@ -17,6 +18,189 @@ Partial Public Class CjenDobavBeldeliaForm
             Me.Location = New Point(GetUser.UserSettings(GetUser.UserID & "|" & Me.Name.ToString & "|Location").Value1, GetUser.UserSettings(GetUser.UserID & "|" & Me.Name.ToString & "|Location").Value2)
         Catch ex As Exception
         End Try
+    End Sub
+
+    ''' <summary>The texts of the form in the user's language (as in CjenovniciDobavljaciForm for the same controls).</summary>
+    Private Sub Resursi()
+        Me.Text = LR(1456, -1)
+        lblTIP.Text = LR(1140, -1)
+        xTP1.Text = LR(3093, -1)
+        xTP2.Text = LR(1456, -1)
+        xTP3.Text = LR(3222, -1)
+
+        colCD_KATBR.Caption = LR(340, -1)
+        colCD_TARIFA.Caption = LR(200, -1)
+        colCD_FC.Caption = LR(1206, -1)
+        colCD_ZT.Caption = LR(1221, -1) & " %"
+        colCD_NC.Caption = LR(1081, -1)
+        colCD_CIJENABEZ.Caption = LR(1995, -1)
+        colCD_CIJENASA.Caption = LR(1998, -1)
+        colCD_DOBAVLJAC.Caption = LR(497, -1) & " #"
+        colDobavljac.Caption = LR(497, -1)
+        colCD_DATUM.Caption = LR(261, -1)
+        colCD_MARZAPOS.Caption = LR(1035, -1) & " %"
+        colCD_EAN13.Caption = LR(339, -1)
+        colCD_MASABRUTO.Caption = LR(778, -1) & " " & LR(342, -1)
+        colCD_MASANETO.Caption = LR(824, -1) & " " & LR(342, -1)
+        colCD_ZAPREMINA.Caption = LR(1779, -1)
+        colCD_PAKOVANJE.Caption = LR(2037, -1)
+        colCD_SIFRA.Caption = LR(181, -1)
+        colCD_NAZIV.Caption = LR(336, -1)
+        colCD_MARKA.Caption = LR(436, -1)
+        colCD_BREND.Caption = LR(137, -1)
+        colCD_ORGBROJ.Caption = LR(478, -1)
+
+        'gcImport
+        lblOdabirDatoteke.Text = LR(2078, -1)
+        lblDobavljac.Text = LR(497, -1)
+        btnOtkazImport.Text = LR(15, 0)
+        btnPregled.Text = LR(1189, 0)
+    End Sub
+
+    ''' <summary>The options menu: 0 save the layout, 1 delete it, 2 choose columns.</summary>
+    Private Sub PopulateComboOpcije()
+        Dim dtOpcije As New DataTable("Opcije")
+        dtOpcije.Columns.Add("ID", GetType(Short))
+        dtOpcije.Columns.Add("Naziv", GetType(String))
+        dtOpcije.Rows.Add(0S, LR(61, -1))
+        dtOpcije.Rows.Add(1S, LR(62, -1))
+        dtOpcije.Rows.Add(2S, LR(138, -1))
+        cboOpcije.Properties.DataSource = dtOpcije
+        cboOpcije.Properties.DisplayMember = "Naziv"
+        cboOpcije.Properties.ValueMember = "ID"
+        cboOpcije.Properties.Columns.Add(New DevExpress.XtraEditors.Controls.LookUpColumnInfo("Naziv", "Naziv", 60))
+    End Sub
+
+    ''' <summary>
+    ''' The suppliers that have a price list (dtDobav: Sifra, Naziv; the service's first two columns)
+    ''' into cboIzborDobavljaca, after a first row "%" for all of them; a non-empty Dobavljac is then
+    ''' selected.
+    ''' </summary>
+    Private Sub PopulateCBODobavljacaZaIzbor(ByVal Dobavljac As String)
+        dtDobav.Rows.Clear()
+        dtDobav.Rows.Add("%", "<" & LR(253) & ">")
+        Dim client As New CloudRMServisi2.CloudRMServisi2Client
+        client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        client.ClientCredentials.UserName.Password = gAutoLoginPassword
+        client.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRMServisi2"))
+        Try
+            Dim ds As DataSet = client.CjenDobavljaca_PopulateCBO(gFirmaGUID)
+            client.Close()
+            If ds IsNot Nothing AndAlso ds.Tables.Count > 0 Then
+                For Each r As DataRow In ds.Tables(0).Rows
+                    dtDobav.Rows.Add(NullToPrazno(r(0)), NullToPrazno(r(1)))
+                Next
+            End If
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("CjenDobavBeldeliaForm-PopulateCBODobavljacaZaIzbor", ex.ToString)
+        End Try
+        cboIzborDobavljaca.Properties.DataSource = dtDobav
+        cboIzborDobavljaca.Properties.DisplayMember = "Naziv"
+        cboIzborDobavljaca.Properties.ValueMember = "Sifra"
+        ' The list may be filled again (after an import); its column is added only once.
+        If Not bDodaoDobavKol Then
+            cboIzborDobavljaca.Properties.Columns.Add(New DevExpress.XtraEditors.Controls.LookUpColumnInfo("Naziv", "Naziv", 145))
+            bDodaoDobavKol = True
+        End If
+        If Dobavljac <> "" Then cboIzborDobavljaca.EditValue = Dobavljac
+    End Sub
+
+    ''' <summary>The suppliers whose web services the import can read (FirmeOznake) into cboDobavljac.</summary>
+    Private Sub PopulateCboDobavljaca()
+        Dim dt As New DataTable("WebDobavljaci")
+        dt.Columns.Add("ID", GetType(Integer))
+        dt.Columns.Add("Naziv", GetType(String))
+        For Each f As FirmeOznake In [Enum].GetValues(GetType(FirmeOznake))
+            dt.Rows.Add(CInt(f), f.ToString)
+        Next
+        cboDobavljac.Properties.DataSource = dt
+        cboDobavljac.Properties.DisplayMember = "Naziv"
+        cboDobavljac.Properties.ValueMember = "ID"
+        cboDobavljac.Properties.Columns.Add(New DevExpress.XtraEditors.Controls.LookUpColumnInfo("Naziv", "Naziv", 145))
+    End Sub
+
+    ''' <summary>The partners for the import's supplier (as in CjenovniciDobavljaciForm).</summary>
+    Private Sub PopulateLookupDobavljaca()
+        GLEDobav.Properties.DataSource = classPartneri.PopulateLookupLINQ()
+        GLEDobav.Properties.DisplayMember = "Naziv"
+        GLEDobav.Properties.ValueMember = "Sifra"
+    End Sub
+
+    ''' <summary>
+    ''' Runs one load of classCjenovnik (Akcija selects the callback of this form) on a background
+    ''' thread.
+    ''' </summary>
+    Private Sub PokreniPunjenjeCjenovnika(ByVal Akcija As String, ByVal Punjenje As Action(Of classCjenovnik))
+        Dim cCj As New classCjenovnik(Me, Akcija, Name, 0)
+        Dim nit As New Thread(Sub() Punjenje(cCj)) With {
+            .IsBackground = True,
+            .Name = Akcija
+        }
+        nit.Start()
+    End Sub
+
+    ''' <summary>Our price list of the warehouse SkladisteCijena (active prices) into GCCijene.</summary>
+    Private Sub PopulateGridCjenovnika()
+        Dim skl As Short = CShort(SkladisteCijena)
+        SetHourGlass(True)
+        PokreniPunjenjeCjenovnika("CjenovnikPripremni", Sub(c) c.PopulateGridCjenDobav_Pripremni(skl))
+    End Sub
+
+    ''' <summary>The inactive prices of the warehouse SkladisteCijena into GCNeaktivniArtikli.</summary>
+    Private Sub PopulateGridCjenovnikaNeaktivnih()
+        Dim skl As Short = CShort(SkladisteCijena)
+        PokreniPunjenjeCjenovnika("CjenovnikPripremniNeaktivni", Sub(c) c.PopulateGridCjenDobav_Pripremni_Neaktivni(skl))
+    End Sub
+
+    ''' <summary>
+    ''' Kod klase classCjenovnik, PopulateGridCjenDobav_Pripremni poziva ovu metodu-to je callback
+    ''' </summary>
+    Friend Sub PopulateGridCjenovnikaCallback(ByVal myDT As DataTable, ByVal sMsg As String)
+        SetHourGlass(False)
+        If myDT Is Nothing Then
+            WarningMessage(sMsg)
+            Exit Sub
+        End If
+        ' Rows made inactive before the inactive list is loaded are kept here (same columns).
+        tmpNeaktivniDT = myDT.Clone
+        GCCijene.DataSource = myDT
+        xTP1.Text = String.Format("{0} ({1}) ", LR(3093, -1), myDT.Rows.Count)
+    End Sub
+
+    ''' <summary>
+    ''' Kod klase classCjenovnik, PopulateGridCjenDobav_Pripremni_Neaktivni poziva ovu metodu-to je callback
+    ''' </summary>
+    Friend Sub PopulateGridCjenovnikaNeaktivnihCallback(ByVal myDT As DataTable, ByVal sMsg As String)
+        ProgressNeaktivnih.Visible = False
+        SetHourGlass(False)
+        If myDT Is Nothing Then
+            WarningMessage(sMsg)
+            Exit Sub
+        End If
+        neaktivniArtikliDT = myDT
+        GCNeaktivniArtikli.DataSource = neaktivniArtikliDT
+        xTP3.Text = String.Format("{0} ({1}) ", LR(3222, -1), neaktivniArtikliDT.Rows.Count)
+    End Sub
+
+    ''' <summary>
+    ''' Kod klase classCjenovnik, PopulateGridCjenDobav (jedan dobavljac ili "%") poziva ovu
+    ''' metodu-to je callback; the check-mark column used for matching is added once.
+    ''' </summary>
+    Friend Sub PopulateGridCjenovnikaDobavljacaCallback(ByVal myDT As DataTable, ByVal sMsg As String)
+        SetHourGlass(False)
+        ProgressStanja.Visible = False
+        If myDT Is Nothing Then
+            WarningMessage(sMsg)
+            Exit Sub
+        End If
+        GControl.DataSource = myDT
+        lblCount.Text = CStr(myDT.Rows.Count)
+        If Not bDodaoSelekt Then
+            selektiranO = New GridCheckMarkSelection(gvCjeneDobavljaca, False)
+            selektiranO.CheckMarkColumn.VisibleIndex = 0
+            bDodaoSelekt = True
+        End If
     End Sub
 
 End Class

@@ -364,7 +364,7 @@ Partial Public Class NarudzbeDobavForm
             Dim tmp As New classCjenovnik(Me, "CjenovnikDobavljaca", Me.Name, 0)
             dobavGridThred = New Threading.Thread(
                 Sub()
-                    tmp.PopulateDataTable3(SamoZaDobavljaca)
+                    tmp.PopulateGridCjenDobav(SamoZaDobavljaca)
                 End Sub)
             With dobavGridThred
                 .IsBackground = True

@@ -383,7 +383,7 @@ Partial Public Class classCjenovnik
         ' The form name is matched in lower case, but PosebnaAkcija is matched exactly. An unknown
         ' form name or action leaves the callback unset, and CallClient then does nothing visible.
         Select Case ImeForme.ToLower
-            Case "cjendobavimtecform"
+            Case "cjendobavbeldeliaform"
                 _ClientForm = CType(_Forma, CjenDobavBeldeliaForm)
                 Select Case PosebnaAkcija
                     Case "CjenovnikDobavljaca"
