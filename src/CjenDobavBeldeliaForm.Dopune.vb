@@ -28,27 +28,19 @@ Partial Public Class CjenDobavBeldeliaForm
         xTP2.Text = LR(1456, -1)
         xTP3.Text = LR(3222, -1)
 
-        colCD_KATBR.Caption = LR(340, -1)
-        colCD_TARIFA.Caption = LR(200, -1)
-        colCD_FC.Caption = LR(1206, -1)
-        colCD_ZT.Caption = LR(1221, -1) & " %"
-        colCD_NC.Caption = LR(1081, -1)
-        colCD_CIJENABEZ.Caption = LR(1995, -1)
-        colCD_CIJENASA.Caption = LR(1998, -1)
-        colCD_DOBAVLJAC.Caption = LR(497, -1) & " #"
-        colDobavljac.Caption = LR(497, -1)
-        colCD_DATUM.Caption = LR(261, -1)
-        colCD_MARZAPOS.Caption = LR(1035, -1) & " %"
-        colCD_EAN13.Caption = LR(339, -1)
-        colCD_MASABRUTO.Caption = LR(778, -1) & " " & LR(342, -1)
-        colCD_MASANETO.Caption = LR(824, -1) & " " & LR(342, -1)
-        colCD_ZAPREMINA.Caption = LR(1779, -1)
-        colCD_PAKOVANJE.Caption = LR(2037, -1)
-        colCD_SIFRA.Caption = LR(181, -1)
-        colCD_NAZIV.Caption = LR(336, -1)
-        colCD_MARKA.Caption = LR(436, -1)
-        colCD_BREND.Caption = LR(137, -1)
-        colCD_ORGBROJ.Caption = LR(478, -1)
+        ' The supplier price-list columns get the resource numbers CjenovniciDobavljaciForm gives
+        ' the same columns.
+        Dim natpisi As New Dictionary(Of DevExpress.XtraGrid.Columns.GridColumn, String) From {
+            {colCD_KATBR, LR(340, -1)}, {colCD_TARIFA, LR(200, -1)}, {colCD_FC, LR(1206, -1)}, {colCD_ZT, LR(1221, -1) & " %"},
+            {colCD_NC, LR(1081, -1)}, {colCD_CIJENABEZ, LR(1995, -1)}, {colCD_CIJENASA, LR(1998, -1)},
+            {colCD_DOBAVLJAC, LR(497, -1) & " #"}, {colDobavljac, LR(497, -1)}, {colCD_DATUM, LR(261, -1)},
+            {colCD_MARZAPOS, LR(1035, -1) & " %"}, {colCD_EAN13, LR(339, -1)}, {colCD_MASABRUTO, LR(778, -1) & " " & LR(342, -1)},
+            {colCD_MASANETO, LR(824, -1) & " " & LR(342, -1)}, {colCD_ZAPREMINA, LR(1779, -1)}, {colCD_PAKOVANJE, LR(2037, -1)},
+            {colCD_SIFRA, LR(181, -1)}, {colCD_NAZIV, LR(336, -1)}, {colCD_MARKA, LR(436, -1)}, {colCD_BREND, LR(137, -1)},
+            {colCD_ORGBROJ, LR(478, -1)}}
+        For Each natpis In natpisi
+            natpis.Key.Caption = natpis.Value
+        Next
 
         'gcImport
         lblOdabirDatoteke.Text = LR(2078, -1)

@@ -163,7 +163,7 @@ Partial Public Class classCjenovnik
         Me.Stanje = NullToNula(skc("SKC_STANJE"))
         Me.POS_APOTEKACIJENABEZ = NullToNula(skc("SKC_POS_APOTEKACIJENABEZ"))
         Me.POS_UDIOZAVODA = NullToNula(skc("SKC_POS_UDIOZAVODA"))
-        Me.HappyHour = CByte(NullToInt16(skc("SKC_HAPPYHOUR")))
+        Me.HappyHour = If(BitUBoolean(skc("SKC_HAPPYHOUR")), CByte(1), CByte(0))
         Me.AtraktivanOd = CDate(NullToDatumPrazan(skc("SKC_ATRAKTIVANOD")))
         Me.AtraktivanDo = CDate(NullToDatumPrazan(skc("SKC_ATRAKTIVANDO")))
         Me.Aktivno = BitUBoolean(skc("SKC_AKTIVNO"))
