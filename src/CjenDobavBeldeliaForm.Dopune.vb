@@ -22,11 +22,12 @@ Partial Public Class CjenDobavBeldeliaForm
 
     ''' <summary>The texts of the form in the user's language (as in CjenovniciDobavljaciForm for the same controls).</summary>
     Private Sub Resursi()
-        Me.Text = LR(1456, -1)
-        lblTIP.Text = LR(1140, -1)
-        xTP1.Text = LR(3093, -1)
-        xTP2.Text = LR(1456, -1)
-        xTP3.Text = LR(3222, -1)
+        Dim tekstovi As New Dictionary(Of Control, String) From {
+            {Me, LR(1456, -1)}, {lblTIP, LR(1140, -1)}, {xTP1, LR(3093, -1)}, {xTP2, LR(1456, -1)}, {xTP3, LR(3222, -1)},
+            {lblOdabirDatoteke, LR(2078, -1)}, {lblDobavljac, LR(497, -1)}, {btnOtkazImport, LR(15, 0)}, {btnPregled, LR(1189, 0)}}
+        For Each tekst In tekstovi
+            tekst.Key.Text = tekst.Value
+        Next
 
         ' The supplier price-list columns get the resource numbers CjenovniciDobavljaciForm gives
         ' the same columns.
@@ -41,12 +42,6 @@ Partial Public Class CjenDobavBeldeliaForm
         For Each natpis In natpisi
             natpis.Key.Caption = natpis.Value
         Next
-
-        'gcImport
-        lblOdabirDatoteke.Text = LR(2078, -1)
-        lblDobavljac.Text = LR(497, -1)
-        btnOtkazImport.Text = LR(15, 0)
-        btnPregled.Text = LR(1189, 0)
     End Sub
 
     ''' <summary>The options menu: 0 save the layout, 1 delete it, 2 choose columns.</summary>
@@ -114,9 +109,11 @@ Partial Public Class CjenDobavBeldeliaForm
 
     ''' <summary>The partners for the import's supplier (as in CjenovniciDobavljaciForm).</summary>
     Private Sub PopulateLookupDobavljaca()
-        GLEDobav.Properties.DataSource = classPartneri.PopulateLookupLINQ()
-        GLEDobav.Properties.DisplayMember = "Naziv"
-        GLEDobav.Properties.ValueMember = "Sifra"
+        With GLEDobav.Properties
+            .DataSource = classPartneri.PopulateLookupLINQ()
+            .DisplayMember = "Naziv"
+            .ValueMember = "Sifra"
+        End With
     End Sub
 
     ''' <summary>
