@@ -85,7 +85,7 @@ Partial Public Class CjenDobavBeldeliaForm
         cboIzborDobavljaca.Properties.DataSource = dtDobav
         cboIzborDobavljaca.Properties.DisplayMember = "Naziv"
         cboIzborDobavljaca.Properties.ValueMember = "Sifra"
-        ' The list may be filled again (after an import); its column is added only once.
+        ' The list can be filled more than once; its column is added only once.
         If Not bDodaoDobavKol Then
             cboIzborDobavljaca.Properties.Columns.Add(New DevExpress.XtraEditors.Controls.LookUpColumnInfo("Naziv", "Naziv", 145))
             bDodaoDobavKol = True
@@ -149,12 +149,14 @@ Partial Public Class CjenDobavBeldeliaForm
         SetHourGlass(False)
         If myDT Is Nothing Then
             WarningMessage(sMsg)
-            Exit Sub
+        Else
+            ' Rows made inactive before the inactive list is loaded are kept here (same columns).
+            tmpNeaktivniDT = myDT.Clone
+            GCCijene.DataSource = myDT
+            xTP1.Text = String.Format("{0} ({1}) ", LR(3093, -1), myDT.Rows.Count)
         End If
-        ' Rows made inactive before the inactive list is loaded are kept here (same columns).
-        tmpNeaktivniDT = myDT.Clone
-        GCCijene.DataSource = myDT
-        xTP1.Text = String.Format("{0} ({1}) ", LR(3093, -1), myDT.Rows.Count)
+        ' Load ends with this list, so isLoading, set in Load, is cleared only once it is bound.
+        isLoading = False
     End Sub
 
     ''' <summary>
