@@ -111,4 +111,246 @@ Partial Public Class GKDnevniForm
         End Select
     End Sub
 
+    ''' <summary>
+    ''' The options of comboOpcije, in the order its SelectedIndexChanged handler is to follow: 0 the
+    ''' CSV import (Import_CSV), 1 the mapped XLS import (Import_XLS), 2 the Excel import
+    ''' (Import_XLSX), 3 the Diners import (ImportExportDiners), 4 the cash-desk XLS import
+    ''' (Import_XLS_Blagajna); the imports this form has and no button reaches.
+    ''' </summary>
+    Private Sub PopulateComboOpcije()
+        For Each opcija As String In New String() {"Import CSV...", "Import XLS...", "Import Excel...", "Import Diners...", "Import XLS " & LR(360, 11) & "..."}
+            comboOpcije.Properties.Items.Add(New DevExpress.XtraEditors.Controls.ImageComboBoxItem(opcija, comboOpcije.Properties.Items.Count, -1))
+        Next
+    End Sub
+
+    ''' <summary>The journal's client of the CloudGK service.</summary>
+    Private Shared Function GKKlijent() As CloudGK.CloudGKClient
+        Dim ws As New CloudGK.CloudGKClient
+        ws.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        ws.ClientCredentials.UserName.Password = gAutoLoginPassword
+        ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudGK"))
+        Return ws
+    End Function
+
+    ''' <summary>The selected orders of the tree as the reports take them: "'VN-NALOG-GODINA','...'".</summary>
+    Private Function OdabraniNalozi() As String
+        Dim lista As New List(Of String)
+        For Each red As Integer In GViewTree.GetSelectedRows
+            lista.Add("'" & NullToPrazno(GViewTree.GetRowCellValue(red, collLokalniID)) & "'")
+        Next
+        Return String.Join(",", lista)
+    End Function
+
+    Private Shared Sub Prikazi(ByVal Izvjestaj As DevExpress.XtraReports.UI.XtraReport, ByVal Direktno As Boolean)
+        Dim rpt As New DevExpress.XtraReports.UI.ReportPrintTool(Izvjestaj, False)
+        If Direktno Then
+            rpt.Print()
+        Else
+            rpt.ShowRibbonPreview()
+            rpt.PreviewRibbonForm.BringToFront()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The prints of the journal: 0 (Print) and 1 (Obrasci, Detalji knjizenja) preview the selected
+    ''' orders with their postings (GKNaloziReport, kind 1, as the order views print them), 6 (Ctrl+P)
+    ''' prints them directly; 2 and 4 the cash-desk report of the focused order in the firm's
+    ''' currency, without and with the contra accounts (GKBlagIzvjestaj); 3, 5, 7, 8 and 9, the
+    ''' payment slips, preview the slip of the focused line (NalogBlagajne).
+    ''' </summary>
+    Private Sub Printaj(ByVal Nacin As Short)
+        Select Case Nacin
+            Case 0, 1, 6
+                If GViewTree.SelectedRowsCount = 0 Then Exit Sub
+                Prikazi(New GKNaloziReport(OdabraniNalozi(), 1), Nacin = 6)
+            Case 2, 4
+                If GViewTree.FocusedRowHandle < 0 Then Exit Sub
+                Prikazi(New GKBlagIzvjestaj(NullToPrazno(GViewTree.GetFocusedRowCellValue(collGKM_VN)), NullToPrazno(GViewTree.GetFocusedRowCellValue(collGKM_NALOG)),
+                                            CDate(GViewTree.GetFocusedRowCellValue(collGKM_DATNALOG)), GetFirma.DomVal, Nacin = 4), False)
+            Case 3, 5, 7, 8, 9
+                NalogBlagajne(False)
+        End Select
+    End Sub
+
+    ''' <summary>The payment slip of the focused line; True prints it at once, False previews it.</summary>
+    Private Sub Printaj_nalog_blagajni_Tekuci(ByVal Direktno As Boolean)
+        NalogBlagajne(Direktno)
+    End Sub
+
+    ''' <summary>
+    ''' The payment slip (RMPOSUplateReport, as Uplata kredita prints it from this grid) of the
+    ''' focused line: its document, partner, description, date and the amount of whichever side it
+    ''' is on.
+    ''' </summary>
+    Private Sub NalogBlagajne(ByVal Direktno As Boolean)
+        If GView.FocusedRowHandle < 0 Then Exit Sub
+        Dim iznos As Decimal = NullToNula(GView.GetFocusedRowCellValue(colGKM_DUGUJE)) + NullToNula(GView.GetFocusedRowCellValue(colGKM_POTRAZUJE))
+        Dim datum As Date = CDate(GView.GetFocusedRowCellValue(colGKM_DATDOK))
+        Dim partner As String = NullToPrazno(GView.GetFocusedRowCellValue(colPARTNER))
+        Prikazi(New RMPOSUplateReport(NullToPrazno(GView.GetFocusedRowCellValue(colGKM_DOK)), datum, iznos, NullToPrazno(GView.GetFocusedRowCellValue(colGKM_PARTNER)), partner, partner,
+                                      iznos, NullToPrazno(GView.GetFocusedRowCellValue(colGKM_OPIS)), datum, 0, True), Direktno)
+    End Sub
+
+    ''' <summary>
+    ''' Posts the focused order through CloudGK Knjizi (the order as FIELD1 VN, FIELD2 number, FIELD3
+    ''' date, as the posting form hands an order over), then reloads the tree and the lines and
+    ''' refreshes the to-do list in the background. Refused offline, as in the fixed-assets journal.
+    ''' </summary>
+    Private Sub Knjizi()
+        If gOnlineOffLine = 0 Then
+            WarningMessage(LR(2746, -1))
+            Exit Sub
+        End If
+        If GView.RowCount = 0 OrElse Not btnKnjizi.Enabled OrElse GViewTree.FocusedRowHandle < 0 Then Exit Sub
+
+        Dim dt As New DataTable("Proknjizeno")
+        dt.Columns.Add("FIELD1", GetType(String))
+        dt.Columns.Add("FIELD2", GetType(String))
+        dt.Columns.Add("FIELD3", GetType(String))
+        dt.Rows.Add(GViewTree.GetFocusedRowCellValue(collGKM_VN), GViewTree.GetFocusedRowCellValue(collGKM_NALOG), GViewTree.GetFocusedRowCellValue(collGKM_DATNALOG))
+        Dim ds As New DataSet
+        ds.Tables.Add(dt)
+
+        Dim poruka As String = String.Empty
+        Dim ws As CloudGK.CloudGKClient = GKKlijent()
+        Try
+            SetHourGlass(True)
+            ws.Knjizi(gFirmaGUID, ds, True, False, poruka)
+            ws.Close()
+        Catch ex As Exception
+            ws.Abort()
+            GlobalServiceMessage("GKDnevniForm-Knjizi", ex.ToString)
+            Exit Sub
+        Finally
+            SetHourGlass(False)
+        End Try
+        If Not String.IsNullOrWhiteSpace(poruka) Then WarningMessage(poruka)
+
+        PopulateTLV()
+        PopulateGrid()
+        Dim d As New ToDoDelegat(AddressOf OsvjeziToDo)
+        d.BeginInvoke(Nothing, Nothing)
+    End Sub
+
+    ''' <summary>Deletes the selected orders of the tree (CloudGK BrisiNalog) after the question; not in the archive view nor without journal rights.</summary>
+    Private Sub BrisiNalog()
+        If myPRIKAZ = 1 Then Exit Sub
+        If GetUser.UserRights(gFirmaGUID).GK < 5 Then
+            WarningMessage(LR(2404, -1))
+            Exit Sub
+        End If
+        Dim redovi() As Integer = GViewTree.GetSelectedRows
+        If redovi.Length = 0 Then Exit Sub
+        If redovi.Length = 1 Then
+            ShowYesNo(LR(2362, -1) & " " & NullToPrazno(GViewTree.GetRowCellValue(redovi(0), collGKM_VN)) & " - " & NullToPrazno(GViewTree.GetRowCellValue(redovi(0), collGKM_NALOG)), "", LR(21, -1), False)
+        Else
+            ShowYesNo(LR(1580, -1), "", LR(21, -1), False)
+        End If
+        If gYesNo = False Then Exit Sub
+
+        Dim poruka As String = String.Empty
+        Dim ws As CloudGK.CloudGKClient = GKKlijent()
+        Try
+            For Each red As Integer In redovi
+                ws.BrisiNalog(gFirmaGUID, NullToPrazno(GViewTree.GetRowCellValue(red, collGKM_VN)), NullToPrazno(GViewTree.GetRowCellValue(red, collGKM_NALOG)),
+                              CShort(GViewTree.GetRowCellValue(red, collGKM_GODINA)), True, poruka)
+                If Not String.IsNullOrWhiteSpace(poruka) Then Exit For
+            Next
+            ws.Close()
+        Catch ex As Exception
+            ws.Abort()
+            poruka = ex.ToString
+        End Try
+
+        If String.IsNullOrWhiteSpace(poruka) Then
+            PopulateTLV()
+            PopulateGrid()
+        Else
+            WarningMessage(poruka)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Deletes the selected lines (CloudGK BrisiStavku, ids joined by commas; isDDC when one of them
+    ''' has a document attached) after the question; the tree is reloaded when the order is left
+    ''' empty.
+    ''' </summary>
+    Private Sub BrisiStavku()
+        If myPRIKAZ = 1 Then Exit Sub
+        If GetUser.UserRights(gFirmaGUID).GK < 5 Then
+            WarningMessage(LR(2404, -1))
+            Exit Sub
+        End If
+        Dim redovi() As Integer = GView.GetSelectedRows
+        If redovi.Length = 0 Then Exit Sub
+        If redovi.Length = 1 Then
+            ShowYesNo(LR(2362, -1) & " " & NullToPrazno(GView.GetRowCellValue(redovi(0), colGKM_KONTO)) & " - " & NullToPrazno(GView.GetRowCellValue(redovi(0), colGKM_OPIS)), "", LR(21, -1), False)
+        Else
+            ShowYesNo(LR(1469, -1), "", LR(21, -1), False)
+        End If
+        If gYesNo = False Then Exit Sub
+
+        Dim idovi As New List(Of String)
+        Dim saDokumentom As Boolean = False
+        For Each red As Integer In redovi
+            idovi.Add(NullToPrazno(GView.GetRowCellValue(red, colGKM_ID)))
+            If NullToPrazno(GView.GetRowCellValue(red, colGKM_DDC)) <> String.Empty Then saDokumentom = True
+        Next
+
+        Dim poruka As String = String.Empty
+        Dim ws As CloudGK.CloudGKClient = GKKlijent()
+        Try
+            ws.BrisiStavku(gFirmaGUID, String.Join(",", idovi), saDokumentom, False, poruka)
+            ws.Close()
+        Catch ex As Exception
+            ws.Abort()
+            poruka = ex.ToString
+        End Try
+
+        If String.IsNullOrWhiteSpace(poruka) Then
+            PopulateGrid()
+            If GView.RowCount = 0 Then PopulateTLV()
+        Else
+            WarningMessage(poruka)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Splits the focused line over the cost units (GKRasporedTroskovaForm): its id, the side its
+    ''' amount is on, the amount, unit and account; the lines are reloaded when the split is saved.
+    ''' </summary>
+    Private Sub RasporedTroskova()
+        If myPRIKAZ = 1 OrElse GView.FocusedRowHandle < 0 Then Exit Sub
+        Dim duguje As Decimal = NullToNula(GView.GetFocusedRowCellValue(colGKM_DUGUJE))
+        Using f As New GKRasporedTroskovaForm
+            f.myID = CInt(GView.GetFocusedRowCellValue(colGKM_ID))
+            f.myDP = If(duguje <> 0D, "D", "P")
+            f.myIznos = If(duguje <> 0D, duguje, NullToNula(GView.GetFocusedRowCellValue(colGKM_POTRAZUJE)))
+            f.myOBRJED = NullToPrazno(GView.GetFocusedRowCellValue(colGKM_OBRJED))
+            f.myKonto = NullToPrazno(GView.GetFocusedRowCellValue(colGKM_KONTO))
+            f.myCallBack = New RefreshDelegat(AddressOf PopulateGrid)
+            f.ShowDialog(Me)
+        End Using
+    End Sub
+
+    ''' <summary>The descriptions were changed on the service: the lines are reloaded.</summary>
+    Private Sub PromjenaOpisaUpitnaCallBack()
+        PopulateGrid()
+    End Sub
+
+    ''' <summary>
+    ''' Moves an imported file into the OBRADJENO folder beside it, as the Syvoza import files its
+    ''' documents; an older copy there is replaced, and a failed move leaves the file where it was.
+    ''' </summary>
+    Private Sub ObradiProcesiraniFajl(ByVal Fajl As String)
+        Dim mapa As String = Path.Combine(Path.GetDirectoryName(Fajl), "OBRADJENO")
+        Dim cilj As String = Path.Combine(mapa, Path.GetFileName(Fajl))
+        Try
+            Directory.CreateDirectory(mapa)
+            If File.Exists(cilj) Then File.Delete(cilj)
+            File.Move(Fajl, cilj)
+        Catch
+        End Try
+    End Sub
+
 End Class

@@ -21,4 +21,74 @@ Partial Public Class GKImportIzvoda
         ID_Izvoda_RaiffeisenSvePrivr = 23
     End Enum
 
+    ''' <summary>The screen's captions: the title is the journal's "import of statements" entry.</summary>
+    Private Sub RESURSI()
+        Me.Text = LR(507, 0)
+        lblTIP.Text = LR(507, 0)
+        btnIzlaz.Text = LR(56, 1)
+        colKonto.Caption = LR(145, -1)
+        colPartner.Caption = LR(452, -1)
+        colIZNOS.Caption = LR(709, -1)
+    End Sub
+
+    ''' <summary>
+    ''' The options of cboOpcije: 0 (LR 61, save settings) keeps the chosen layout and turnover type
+    ''' as the firm's defaults, the FirmaSettings ImportIzvoda_Index and ImportIzvoda_Tip that Load
+    ''' restores.
+    ''' </summary>
+    Private Sub PopulateComboOpcije()
+        Dim dt As New DataTable("Opcije")
+        dt.Columns.Add("ID", GetType(Short))
+        dt.Columns.Add("Naziv", GetType(String))
+        dt.Rows.Add(0S, LR(61, -1))
+        cboOpcije.Properties.DataSource = dt
+        cboOpcije.Properties.DisplayMember = "Naziv"
+        cboOpcije.Properties.ValueMember = "ID"
+        cboOpcije.Properties.Columns.Add(New DevExpress.XtraEditors.Controls.LookUpColumnInfo("Naziv", "Naziv", 60))
+    End Sub
+
+    ''' <summary>
+    ''' The 27 statement layouts of cboBanke (DropDownRows 27), by position: the positions GKbanke
+    ''' names carry that name, the others (matched by number in PrikaziGridNakonOdabiraFajla) their
+    ''' number.
+    ''' </summary>
+    Private Sub PopulateCboBanke()
+        ReDim nizBanaka(26)
+        For i As Integer = 0 To 26
+            If [Enum].IsDefined(GetType(GKbanke), i) Then
+                nizBanaka(i) = [Enum].GetName(GetType(GKbanke), i).Replace("ID_Izvoda_", "").Replace("_", " ")
+            Else
+                nizBanaka(i) = "Izvod " & i
+            End If
+        Next
+        cboBanke.Properties.Items.Clear()
+        For Each banka As String In nizBanaka
+            cboBanke.Properties.Items.Add(banka)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Gives each statement line the account and partner of the learned rule that fits it: a rule of
+    ''' this layout (Tip, the cboBanke position, as the header rules) for the line's side (DugPot 0
+    ''' for a debit "D", 1 for a credit "C"; 2 are the header rules) whose Uslov1 is one of the
+    ''' line's counterparty fields (NALOGOPRIMAC_1 to 3). Such a line is marked Nauceno 1.
+    ''' </summary>
+    Private Sub Pridruzivanje()
+        Dim dv As DataView = TryCast(GCC.DataSource, DataView)
+        If dv Is Nothing Then Exit Sub
+        For Each red As DataRowView In dv
+            Dim strana As Integer = If(NullToPrazno(red("KNJIZENJE")) = "D", 0, 1)
+            Dim nalogoprimci() As String = {NullToPrazno(red("NALOGOPRIMAC_1")).Trim, NullToPrazno(red("NALOGOPRIMAC_2")).Trim, NullToPrazno(red("NALOGOPRIMAC_3")).Trim}
+            For Each pravilo As DataRow In pravilaDT.Select("Tip=" & cboBanke.SelectedIndex & " AND DugPot=" & strana)
+                Dim uslov As String = NullToPrazno(pravilo("Uslov1")).Trim
+                If uslov <> "" AndAlso nalogoprimci.Contains(uslov) Then
+                    red("Konto") = pravilo("Konto")
+                    red("Partner") = pravilo("Partner")
+                    red("Nauceno") = "1"
+                End If
+            Next
+        Next
+        GCC.RefreshDataSource()
+    End Sub
+
 End Class

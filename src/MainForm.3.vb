@@ -69,7 +69,7 @@ Partial Public Class MainForm
             End
         End If
 
-        PostaviLicencu(Web.ClientServices.ConnectivityStatus.IsOffline)
+        PostaviLicencu(System.Web.ClientServices.ConnectivityStatus.IsOffline)
         OsvjeziMojaFirma(gFirmaGUID)
 
         fConnect = New ConnectForm(10)

@@ -32,4 +32,183 @@ Partial Public Class ObracunPlataForm
         GCSta.DataSource = classPlateSTA.PopulateGrid(zaZagID)
     End Sub
 
+    ''' <summary>
+    ''' Runs one payroll operation on SolreRel (Poziv returns the service's message); False, with the
+    ''' message shown, when it throws or answers with a message.
+    ''' </summary>
+    Private Shared Function Servis(ByVal Poziv As Func(Of SolreRel.SolreRelClient, String), ByVal Opis As String) As Boolean
+        Dim poruka As String
+        Dim ws As SolreRel.SolreRelClient = SolreRelKlijent()
+        Try
+            SetHourGlass(True)
+            poruka = Poziv(ws)
+            ws.Close()
+        Catch ex As Exception
+            ws.Abort()
+            GlobalServiceMessage(Opis, ex.ToString)
+            Return False
+        Finally
+            SetHourGlass(False)
+        End Try
+        If Not String.IsNullOrWhiteSpace(poruka) Then
+            WarningMessage(poruka)
+            Return False
+        End If
+        Return True
+    End Function
+
+    ''' <summary>The id of the focused payroll header.</summary>
+    Private Function FokusiraniZagID() As Integer
+        Return CInt(GVObracuni.GetFocusedRowCellValue(colPLZ_IDzag))
+    End Function
+
+    ''' <summary>Stores the payment date of the focused payroll (SolreRel AzurirajDatumIsplate) and shows it in the header row.</summary>
+    Private Function SnimiDatumIsplate() As Boolean
+        If GVObracuni.FocusedRowHandle < 0 OrElse deDatumIsplate.EditValue Is Nothing Then Return False
+        Dim zag As String = CStr(FokusiraniZagID())
+        Dim datum As Date = CDate(deDatumIsplate.EditValue)
+        Dim ok As Boolean = Servis(Function(ws)
+                                       Dim poruka As String = String.Empty
+                                       ws.AzurirajDatumIsplate(gFirmaGUID, zag, datum, poruka)
+                                       Return poruka
+                                   End Function, "ObracunPlataForm-SnimiDatumIsplate")
+        If ok Then GVObracuni.SetFocusedRowCellValue(colPLZ_DATUMISPLATE, datum)
+        Return ok
+    End Function
+
+    ''' <summary>Gives every employee of the focused payroll the chosen allowance, its amount and kind (rgNaknadeVrste).</summary>
+    Private Function DodajNaknadeSvimRadnicima() As Boolean
+        If GVObracuni.FocusedRowHandle < 0 OrElse LookUpNaknade.EditValue Is Nothing Then Return False
+        Return classPlateDodaci.DodajNaknaduSvimRadnicima(FokusiraniZagID(), CShort(LookUpNaknade.EditValue), LookUpNaknade.Text, NullToNula(ceIznosNaknade.EditValue), CShort(rgNaknadeVrste.EditValue))
+    End Function
+
+    ''' <summary>
+    ''' The textile-industry recalculation of the focused payroll (SolreRel TekstilniPreracun) on the
+    ''' base entered in the allowance panel, for the chosen cost unit.
+    ''' </summary>
+    Private Function PreracunUTekstilnojIndustriji() As Boolean
+        If GVObracuni.FocusedRowHandle < 0 Then Return False
+        Dim zag As Integer = FokusiraniZagID()
+        Dim osnovica As Decimal = NullToNula(ceIznosNaknade.EditValue)
+        Dim obrJed As String = NullToPrazno(LookUpObrJed.EditValue)
+        Return Servis(Function(ws) ws.TekstilniPreracun(gFirmaGUID, zag, osnovica, obrJed), "ObracunPlataForm-TekstilniPreracun")
+    End Function
+
+    ''' <summary>Adds the employees checked in the list (their P_SIFRA, joined by commas) to the focused payroll for its year.</summary>
+    Private Function DodajRadnike() As Boolean
+        If GVObracuni.FocusedRowHandle < 0 OrElse selektiranO Is Nothing Then Return False
+        Dim radnici As New List(Of String)
+        For i As Integer = 0 To selektiranO.SelectedCount - 1
+            radnici.Add(NullToPrazno(CType(selektiranO.GetSelectedRow(i), DataRowView)("P_SIFRA")))
+        Next
+        If radnici.Count = 0 Then Return False
+        Return classPlateSTA.DodajRadnikeServis(FokusiraniZagID(), String.Join(",", radnici), CShort(GVObracuni.GetFocusedRowCellValue(colPLZ_GODINA)))
+    End Function
+
+    ''' <summary>Gives every employee of the focused payroll the chosen base (its kind, amount and the base's own settings from the lookup).</summary>
+    Private Function DodajOsnoviceSvimRadnicima() As Boolean
+        If GVObracuni.FocusedRowHandle < 0 OrElse LookUpOsnovice.EditValue Is Nothing Then Return False
+        Return classPlateDodaci.DodajOsnovicuSvimRadnicima(FokusiraniZagID(), CShort(LookUpOsnovice.EditValue), LookUpOsnovice.Text, NullToNula(ceIznosOsnovice.EditValue), CShort(rgOsnoviceVrste.EditValue),
+                                                          CShort(NullToNula(LookUpOsnovice.GetColumnValue("PLOS_MINULI"))), CShort(NullToNula(LookUpOsnovice.GetColumnValue("PLOS_STIM"))),
+                                                          CShort(NullToNula(LookUpOsnovice.GetColumnValue("PLOS_VRSTA"))), CShort(NullToNula(LookUpOsnovice.GetColumnValue("PLOS_TIP"))),
+                                                          NullToNula(LookUpOsnovice.GetColumnValue("PLOS_STOPA")), CShort(GVObracuni.GetFocusedRowCellValue(colPLZ_GODINA)))
+    End Function
+
+    ''' <summary>
+    ''' Posts the focused payroll to the general ledger on the order date (SolreRel KnjiziPlatu, per
+    ''' employee when chkPoRadiku is checked; with the cost split of myDTPosto when one is set).
+    ''' </summary>
+    Private Function KreirajFinNalog() As Boolean
+        If GVObracuni.FocusedRowHandle < 0 OrElse deDatumNaloga.EditValue Is Nothing Then Return False
+        Dim zag As String = CStr(FokusiraniZagID())
+        Dim datum As Date = CDate(deDatumNaloga.EditValue)
+        Dim poRadniku As Short = If(chkPoRadiku.Checked, 1S, 0S)
+        Dim dsPosto As DataSet = Nothing
+        If myDTPosto IsNot Nothing Then
+            dsPosto = New DataSet
+            dsPosto.Tables.Add(myDTPosto.Copy)
+        End If
+        Return Servis(Function(ws)
+                          Dim poruka As String = String.Empty
+                          If dsPosto Is Nothing Then
+                              ws.KnjiziPlatu(gFirmaGUID, zag, datum, poRadniku, poruka)
+                          Else
+                              ws.KnjiziPlatu_Sa_Rasporedom(gFirmaGUID, zag, datum, poRadniku, dsPosto, poruka)
+                          End If
+                          Return poruka
+                      End Function, "ObracunPlataForm-KreirajFinNalog")
+    End Function
+
+    ''' <summary>
+    ''' Saves the header in the editor (SolreRel SnimiObracun, one row of the PLZ_ columns as
+    ''' classPlateZAG reads them): a full recalculation when the header is new or one of the rates
+    ''' kept in the editors' Tag changed; only the header when chkSnimiSamoZaglavlje is checked. The
+    ''' list of payrolls is then reloaded with the new header focused.
+    ''' </summary>
+    Private Function SnimiZaglavlje() As Boolean
+        If lookupPLZ_MJESEC.EditValue Is Nothing OrElse Not IsNumeric(txtPLZ_GODINA.Text) Then
+            WarningMessage(LR(176, -1))
+            Return False
+        End If
+        Dim dt As New DataTable("tblPlaZag")
+        Dim red As DataRow = dt.NewRow
+        Dim polja As New Dictionary(Of String, Object) From {
+            {"PLZ_ID", zagID}, {"PLZ_MJESEC", lookupPLZ_MJESEC.EditValue}, {"PLZ_GODINA", CShort(txtPLZ_GODINA.Text)}, {"PLZ_DIO", cePLZ_DIO.EditValue},
+            {"PLZ_FOND", cePLZ_FOND.EditValue}, {"PLZ_OSNOV", cePLZ_OSNOV.EditValue}, {"PLZ_ZDRR_POSTO", cePLZ_ZDRR_POSTO.EditValue}, {"PLZ_ZDRF_POSTO", cePLZ_ZDRF_POSTO.EditValue},
+            {"PLZ_PIOR_POSTO", cePLZ_PIOR_POSTO.EditValue}, {"PLZ_PIOF_POSTO", cePLZ_PIOF_POSTO.EditValue}, {"PLZ_NEZR_POSTO", cePLZ_NEZR_POSTO.EditValue}, {"PLZ_NEZF_POSTO", cePLZ_NEZF_POSTO.EditValue},
+            {"PLZ_POREZ_POSTO", cePLZ_POREZ_POSTO.EditValue}, {"PLZ_POREZN_POSTO", cePLZ_POREZN_POSTO.EditValue}, {"PLZ_POREZV_POSTO", cePLZ_POREZV_POSTO.EditValue},
+            {"PLZ_LICNI_ODBITAK", cePLZ_LICNI_ODBITAK.EditValue}, {"PLZ_ENTITET", rgEntiteti.EditValue}, {"PLZ_DJER_POSTO", cePLZ_DJER_POSTO.EditValue},
+            {"PLZ_DATUMISPLATE", If(IsDate(txtPLZ_DATUMISPLATE.Text), CObj(CDate(txtPLZ_DATUMISPLATE.Text)), DBNull.Value)}, {"PLZ_VrstaIsplate", cboVrstaIsplate.SelectedIndex + 1},
+            {"PLZ_INVAL_IZNOS", cePLZ_INVAL_IZNOS.EditValue}, {"PLZ_KOM_IZNOS", cePLZ_KOM_IZNOS.EditValue}, {"PLZ_KOM_IZNOS2", cePLZ_KOM_IZNOS2.EditValue},
+            {"PLZ_DOBIT", cePLZ_DOBIT.EditValue}, {"PLZ_TURISTICKE", cePLZ_TURISTICKE.EditValue}, {"PLZ_SUME", cePLZ_SUME.EditValue}}
+        For Each p As KeyValuePair(Of String, Object) In polja
+            dt.Columns.Add(p.Key, If(p.Value Is Nothing OrElse IsDBNull(p.Value), GetType(Date), p.Value.GetType))
+            red(p.Key) = If(p.Value, DBNull.Value)
+        Next
+        dt.Rows.Add(red)
+        Dim ds As New DataSet("tblPlaZag")
+        ds.Tables.Add(dt)
+
+        Dim puniPreracun As Boolean = isNew
+        For Each ce As Object In New Object() {cePLZ_FOND, cePLZ_OSNOV, cePLZ_ZDRR_POSTO, cePLZ_PIOR_POSTO, cePLZ_NEZR_POSTO, cePLZ_POREZ_POSTO, cePLZ_DJER_POSTO, cePLZ_LICNI_ODBITAK}
+            If NullToNula(ce.Properties.Tag) <> NullToNula(ce.EditValue) Then puniPreracun = True
+        Next
+        Dim samoZaglavlje As Boolean = chkSnimiSamoZaglavlje.Checked
+        Dim godina As Short = CShort(txtPLZ_GODINA.Text)
+        Dim noviID As Integer = zagID
+        If Not Servis(Function(ws)
+                          Dim poruka As String = String.Empty
+                          noviID = ws.SnimiObracun(gFirmaGUID, ds, isNew, puniPreracun, samoZaglavlje, godina, poruka)
+                          Return poruka
+                      End Function, "ObracunPlataForm-SnimiZaglavlje") Then Return False
+
+        zagID = noviID
+        gcObracuni.DataSource = classPlateZAG.PopulateGridZag(myPRIKAZ)
+        GVObracuni.FocusedRowHandle = GVObracuni.LocateByValue(0, colPLZ_IDzag, zagID)
+        Return True
+    End Function
+
+    ''' <summary>The employees' lines of the payroll, as the list shows them (PrintableComponentLink1 on GCSta).</summary>
+    Private Sub PRINTAJ()
+        PrintajLink(PrintableComponentLink1, LookAndFeel)
+    End Sub
+
+    ''' <summary>
+    ''' The line editor saved a line: its row in the list takes the saved values (the columns both
+    ''' share); a line the list does not hold reloads the list.
+    ''' </summary>
+    Private Sub UpdateStavkeCallBack(ByVal idStavke As Integer, ByVal rowStavke As DataRow)
+        Dim dt As DataTable = TryCast(GCSta.DataSource, DataTable)
+        Dim red As DataRow = Nothing
+        If dt IsNot Nothing AndAlso dt.Columns.Contains("PLS_ID") Then red = dt.Select("PLS_ID = " & idStavke).FirstOrDefault
+        If red Is Nothing OrElse rowStavke Is Nothing Then
+            PopulateGridStavke(FokusiraniZagID())
+            Exit Sub
+        End If
+        For Each c As DataColumn In rowStavke.Table.Columns
+            If dt.Columns.Contains(c.ColumnName) AndAlso Not dt.Columns(c.ColumnName).ReadOnly Then red(c.ColumnName) = rowStavke(c)
+        Next
+        dt.AcceptChanges()
+    End Sub
+
 End Class

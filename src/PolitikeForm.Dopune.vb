@@ -40,4 +40,34 @@ Partial Public Class PolitikeForm
         End If
     End Sub
 
+    ''' <summary>
+    ''' The policies of this screen's kind from the shared cache (POL_KUPACDOBAVLJAC = MyPosiljalac,
+    ''' the kind the policy wizard saves, where the cache carries that column), filtered by myFilter.
+    ''' </summary>
+    Private Sub PopulateGrid()
+        Dim filter As String = myFilter
+        If classPolitike.cachePolitike.Columns.Contains("POL_KUPACDOBAVLJAC") Then
+            filter = "POL_KUPACDOBAVLJAC = " & MyPosiljalac & If(String.IsNullOrEmpty(filter), "", " AND (" & filter & ")")
+        End If
+        Dim dv As New DataView(classPolitike.cachePolitike)
+        dv.RowFilter = filter
+        GControl.DataSource = dv
+        ButtonsEnabled()
+    End Sub
+
+    ''' <summary>Empties the policy editor for a new entry: no partner, article or group, zero discounts and priority, no dates; active.</summary>
+    Private Sub ClearFields()
+        For Each ed As Object In New Object() {POL_NAZIV_2, POL_TIPPARTNERA_2, POL_SIFRA_2, POL_GRUPA_2, POL_PROIZVODJAC_2, POL_PARTNER_2,
+                                                                                                   POL_VRIJEDIOD_2, POL_VRIJEDIDO_2, POL_TIP_2, POL_RANG_2, POL_MARKA_2, POL_SKLADISTE_2, teVrijediOd, teVrijediDo}
+            ed.EditValue = Nothing
+        Next
+        For Each ed As Object In New Object() {POL_VP_2, POL_MP_2, POL_PRO_2, POL_PRIORITET_2, POL_SUPERPOLJE_2}
+            ed.EditValue = 0
+        Next
+        lbnSifra.Text = String.Empty
+        lbnProizvodjac.Text = String.Empty
+        lbnPartner.Text = String.Empty
+        ceAktivno.Checked = True
+    End Sub
+
 End Class
