@@ -123,15 +123,6 @@ Partial Public Class GKDnevniForm
         Next
     End Sub
 
-    ''' <summary>The journal's client of the CloudGK service.</summary>
-    Private Shared Function GKKlijent() As CloudGK.CloudGKClient
-        Dim ws As New CloudGK.CloudGKClient
-        ws.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
-        ws.ClientCredentials.UserName.Password = gAutoLoginPassword
-        ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudGK"))
-        Return ws
-    End Function
-
     ''' <summary>The selected orders of the tree as the reports take them: "'VN-NALOG-GODINA','...'".</summary>
     Private Function OdabraniNalozi() As String
         Dim lista As New List(Of String)
@@ -211,108 +202,65 @@ Partial Public Class GKDnevniForm
         Dim ds As New DataSet
         ds.Tables.Add(dt)
 
-        Dim poruka As String = String.Empty
-        Dim ws As CloudGK.CloudGKClient = GKKlijent()
-        Try
-            SetHourGlass(True)
-            ws.Knjizi(gFirmaGUID, ds, True, False, poruka)
-            ws.Close()
-        Catch ex As Exception
-            ws.Abort()
-            GlobalServiceMessage("GKDnevniForm-Knjizi", ex.ToString)
-            Exit Sub
-        Finally
-            SetHourGlass(False)
-        End Try
-        If Not String.IsNullOrWhiteSpace(poruka) Then WarningMessage(poruka)
-
+        If Not Pozovi(Prijavi(New CloudGK.CloudGKClient, "CloudGK"), Function(ws)
+                                                                         Dim poruka As String = String.Empty
+                                                                         ws.Knjizi(gFirmaGUID, ds, True, False, poruka)
+                                                                         Return poruka
+                                                                     End Function, "GKDnevniForm-Knjizi") Then Exit Sub
         PopulateTLV()
         PopulateGrid()
         Dim d As New ToDoDelegat(AddressOf OsvjeziToDo)
         d.BeginInvoke(Nothing, Nothing)
     End Sub
 
-    ''' <summary>Deletes the selected orders of the tree (CloudGK BrisiNalog) after the question; not in the archive view nor without journal rights.</summary>
-    Private Sub BrisiNalog()
-        If myPRIKAZ = 1 Then Exit Sub
+    ''' <summary>
+    ''' Deleting is refused in the archive view and, with a message, without journal rights (as the
+    ''' editing buttons); otherwise the question names the single item (Opis) or asks about the
+    ''' selection (resource PitanjeZaVise).
+    ''' </summary>
+    Private Function PotvrdiBrisanje(ByVal Broj As Integer, ByVal Opis As String, ByVal PitanjeZaVise As Integer) As Boolean
+        If myPRIKAZ = 1 OrElse Broj = 0 Then Return False
         If GetUser.UserRights(gFirmaGUID).GK < 5 Then
             WarningMessage(LR(2404, -1))
-            Exit Sub
+            Return False
         End If
+        ShowYesNo(If(Broj = 1, LR(2362, -1) & " " & Opis, LR(PitanjeZaVise, -1)), "", LR(21, -1), False)
+        Return gYesNo <> 0
+    End Function
+
+    ''' <summary>Deletes the selected orders of the tree (CloudGK BrisiNalog, from the journal) and reloads the tree and the lines.</summary>
+    Private Sub BrisiNalog()
         Dim redovi() As Integer = GViewTree.GetSelectedRows
-        If redovi.Length = 0 Then Exit Sub
-        If redovi.Length = 1 Then
-            ShowYesNo(LR(2362, -1) & " " & NullToPrazno(GViewTree.GetRowCellValue(redovi(0), collGKM_VN)) & " - " & NullToPrazno(GViewTree.GetRowCellValue(redovi(0), collGKM_NALOG)), "", LR(21, -1), False)
-        Else
-            ShowYesNo(LR(1580, -1), "", LR(21, -1), False)
-        End If
-        If gYesNo = False Then Exit Sub
-
-        Dim poruka As String = String.Empty
-        Dim ws As CloudGK.CloudGKClient = GKKlijent()
-        Try
-            For Each red As Integer In redovi
-                ws.BrisiNalog(gFirmaGUID, NullToPrazno(GViewTree.GetRowCellValue(red, collGKM_VN)), NullToPrazno(GViewTree.GetRowCellValue(red, collGKM_NALOG)),
-                              CShort(GViewTree.GetRowCellValue(red, collGKM_GODINA)), True, poruka)
-                If Not String.IsNullOrWhiteSpace(poruka) Then Exit For
-            Next
-            ws.Close()
-        Catch ex As Exception
-            ws.Abort()
-            poruka = ex.ToString
-        End Try
-
-        If String.IsNullOrWhiteSpace(poruka) Then
-            PopulateTLV()
-            PopulateGrid()
-        Else
-            WarningMessage(poruka)
-        End If
+        If redovi.Length = 0 OrElse Not PotvrdiBrisanje(redovi.Length, NullToPrazno(GViewTree.GetRowCellValue(redovi(0), collGKM_VN)) & " - " & NullToPrazno(GViewTree.GetRowCellValue(redovi(0), collGKM_NALOG)), 1580) Then Exit Sub
+        Pozovi(Prijavi(New CloudGK.CloudGKClient, "CloudGK"), Function(ws)
+                                                                 Dim poruka As String = String.Empty
+                                                                 For Each red As Integer In redovi
+                                                                     ws.BrisiNalog(gFirmaGUID, NullToPrazno(GViewTree.GetRowCellValue(red, collGKM_VN)), NullToPrazno(GViewTree.GetRowCellValue(red, collGKM_NALOG)),
+                                                                                   CShort(GViewTree.GetRowCellValue(red, collGKM_GODINA)), True, poruka)
+                                                                     If Not String.IsNullOrWhiteSpace(poruka) Then Exit For
+                                                                 Next
+                                                                 Return poruka
+                                                             End Function, "GKDnevniForm-BrisiNalog")
+        PopulateTLV()
+        PopulateGrid()
     End Sub
 
     ''' <summary>
     ''' Deletes the selected lines (CloudGK BrisiStavku, ids joined by commas; isDDC when one of them
-    ''' has a document attached) after the question; the tree is reloaded when the order is left
-    ''' empty.
+    ''' has a document attached); the tree is reloaded when the order is left empty.
     ''' </summary>
     Private Sub BrisiStavku()
-        If myPRIKAZ = 1 Then Exit Sub
-        If GetUser.UserRights(gFirmaGUID).GK < 5 Then
-            WarningMessage(LR(2404, -1))
-            Exit Sub
-        End If
         Dim redovi() As Integer = GView.GetSelectedRows
-        If redovi.Length = 0 Then Exit Sub
-        If redovi.Length = 1 Then
-            ShowYesNo(LR(2362, -1) & " " & NullToPrazno(GView.GetRowCellValue(redovi(0), colGKM_KONTO)) & " - " & NullToPrazno(GView.GetRowCellValue(redovi(0), colGKM_OPIS)), "", LR(21, -1), False)
-        Else
-            ShowYesNo(LR(1469, -1), "", LR(21, -1), False)
-        End If
-        If gYesNo = False Then Exit Sub
-
-        Dim idovi As New List(Of String)
-        Dim saDokumentom As Boolean = False
-        For Each red As Integer In redovi
-            idovi.Add(NullToPrazno(GView.GetRowCellValue(red, colGKM_ID)))
-            If NullToPrazno(GView.GetRowCellValue(red, colGKM_DDC)) <> String.Empty Then saDokumentom = True
-        Next
-
-        Dim poruka As String = String.Empty
-        Dim ws As CloudGK.CloudGKClient = GKKlijent()
-        Try
-            ws.BrisiStavku(gFirmaGUID, String.Join(",", idovi), saDokumentom, False, poruka)
-            ws.Close()
-        Catch ex As Exception
-            ws.Abort()
-            poruka = ex.ToString
-        End Try
-
-        If String.IsNullOrWhiteSpace(poruka) Then
-            PopulateGrid()
-            If GView.RowCount = 0 Then PopulateTLV()
-        Else
-            WarningMessage(poruka)
-        End If
+        If redovi.Length = 0 OrElse Not PotvrdiBrisanje(redovi.Length, NullToPrazno(GView.GetRowCellValue(redovi(0), colGKM_KONTO)) & " - " & NullToPrazno(GView.GetRowCellValue(redovi(0), colGKM_OPIS)), 1469) Then Exit Sub
+        Dim idovi As String = String.Join(",", redovi.Select(Function(red) NullToPrazno(GView.GetRowCellValue(red, colGKM_ID))))
+        Dim saDokumentom As Boolean = redovi.Any(Function(red) NullToPrazno(GView.GetRowCellValue(red, colGKM_DDC)) <> String.Empty)
+        If Not Pozovi(Prijavi(New CloudGK.CloudGKClient, "CloudGK"), Function(ws)
+                                                                         Dim poruka As String = String.Empty
+                                                                         ws.BrisiStavku(gFirmaGUID, idovi, saDokumentom, False, poruka)
+                                                                         Return poruka
+                                                                     End Function, "GKDnevniForm-BrisiStavku") Then Exit Sub
+        PopulateGrid()
+        If GView.RowCount = 0 Then PopulateTLV()
     End Sub
 
     ''' <summary>

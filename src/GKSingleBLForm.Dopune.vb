@@ -14,15 +14,12 @@ Partial Public Class GKSingleBLForm
         End If
 
         _mojID = NewInt()
-        txtDokument.Text = String.Empty
-        txtOpisKnjizenja.Text = String.Empty
-        txtPartner.Text = String.Empty
-        lbnPartner.Text = String.Empty
-        ceDuguje.EditValue = FMDec(0, 2)
-        cePotrazuje.EditValue = FMDec(0, 2)
-        ceOsnovicaIzlaz.EditValue = FMDec(0, 2)
-        ceOsnovicaUlaz.EditValue = FMDec(0, 2)
-        cePDVIznos.EditValue = FMDec(0, 2)
+        For Each c As Control In New Control() {txtDokument, txtOpisKnjizenja, txtPartner, lbnPartner}
+            c.Text = String.Empty
+        Next
+        For Each ce As DevExpress.XtraEditors.CalcEdit In New DevExpress.XtraEditors.CalcEdit() {ceDuguje, cePotrazuje, ceOsnovicaIzlaz, ceOsnovicaUlaz, cePDVIznos}
+            ce.EditValue = FMDec(0, 2)
+        Next
         LookUpPDVKnjiga.EditValue = Nothing
         txtDokument.Focus()
     End Sub

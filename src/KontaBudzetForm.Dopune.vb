@@ -34,14 +34,6 @@ Partial Public Class KontaBudzetForm
         txtTT.Text = FormatNumber(ukupnoB + ukupnoR, 2)
     End Sub
 
-    Private Shared Function BudzetKlijent() As CloudBudzet.CloudBudzetClient
-        Dim ws As New CloudBudzet.CloudBudzetClient
-        ws.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
-        ws.ClientCredentials.UserName.Password = gAutoLoginPassword
-        ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudBudzet"))
-        Return ws
-    End Function
-
     ''' <summary>Opens the focused budget row in the editor: its account (fixed), unit and the twelve budget and rebalance amounts.</summary>
     Private Sub Izmjeni()
         If Not btnIzmjeni.Enabled OrElse GView.FocusedRowHandle < 0 Then Exit Sub
@@ -71,20 +63,8 @@ Partial Public Class KontaBudzetForm
         If Not btnBrisi.Enabled OrElse GView.FocusedRowHandle < 0 Then Exit Sub
         ShowYesNo(LR(2362, -1) & " " & NullToPrazno(GView.GetFocusedRowCellValue(colKonto)), "", LR(21, -1), False)
         If gYesNo = False Then Exit Sub
-        Dim poruka As String = String.Empty
-        Dim ws As CloudBudzet.CloudBudzetClient = BudzetKlijent()
-        Try
-            poruka = ws.Budzet_Brisi(gFirmaGUID, CInt(GView.GetFocusedRowCellValue(colID)))
-            ws.Close()
-        Catch ex As Exception
-            ws.Abort()
-            poruka = ex.ToString
-        End Try
-        If String.IsNullOrWhiteSpace(poruka) Then
-            PopulateGrid()
-        Else
-            WarningMessage(poruka)
-        End If
+        Dim id As Integer = CInt(GView.GetFocusedRowCellValue(colID))
+        If Pozovi(Prijavi(New CloudBudzet.CloudBudzetClient, "CloudBudzet"), Function(ws) ws.Budzet_Brisi(gFirmaGUID, id), "KontaBudzetForm-Brisi") Then PopulateGrid()
     End Sub
 
     ''' <summary>
@@ -99,28 +79,18 @@ Partial Public Class KontaBudzetForm
         End If
         Dim b() As DevExpress.XtraEditors.CalcEdit = EditoriBudzeta()
         Dim r() As DevExpress.XtraEditors.CalcEdit = EditoriRebalansa()
-        Dim poruka As String = String.Empty
-        Dim ws As CloudBudzet.CloudBudzetClient = BudzetKlijent()
-        Try
-            SetHourGlass(True)
-            ws.Budzet_Snimi(gFirmaGUID, isNew, myID, CInt(lblGodina.Text), txtKonto.Text.Trim, txtObrJed.Text.Trim,
-                            NullToNula(b(0).EditValue), NullToNula(r(0).EditValue), NullToNula(b(1).EditValue), NullToNula(r(1).EditValue),
-                            NullToNula(b(2).EditValue), NullToNula(r(2).EditValue), NullToNula(b(3).EditValue), NullToNula(r(3).EditValue),
-                            NullToNula(b(4).EditValue), NullToNula(r(4).EditValue), NullToNula(b(5).EditValue), NullToNula(r(5).EditValue),
-                            NullToNula(b(6).EditValue), NullToNula(r(6).EditValue), NullToNula(b(7).EditValue), NullToNula(r(7).EditValue),
-                            NullToNula(b(8).EditValue), NullToNula(r(8).EditValue), NullToNula(b(9).EditValue), NullToNula(r(9).EditValue),
-                            NullToNula(b(10).EditValue), NullToNula(r(10).EditValue), NullToNula(b(11).EditValue), NullToNula(r(11).EditValue), poruka)
-            ws.Close()
-        Catch ex As Exception
-            ws.Abort()
-            poruka = ex.ToString
-        Finally
-            SetHourGlass(False)
-        End Try
-        If Not String.IsNullOrWhiteSpace(poruka) Then
-            WarningMessage(poruka)
-            Exit Sub
-        End If
+        Dim godina As Integer = CInt(lblGodina.Text)
+        If Not Pozovi(Prijavi(New CloudBudzet.CloudBudzetClient, "CloudBudzet"), Function(ws)
+                                                                                 Dim poruka As String = String.Empty
+                                                                                 ws.Budzet_Snimi(gFirmaGUID, isNew, myID, godina, txtKonto.Text.Trim, txtObrJed.Text.Trim,
+                                                                                                 NullToNula(b(0).EditValue), NullToNula(r(0).EditValue), NullToNula(b(1).EditValue), NullToNula(r(1).EditValue),
+                                                                                                 NullToNula(b(2).EditValue), NullToNula(r(2).EditValue), NullToNula(b(3).EditValue), NullToNula(r(3).EditValue),
+                                                                                                 NullToNula(b(4).EditValue), NullToNula(r(4).EditValue), NullToNula(b(5).EditValue), NullToNula(r(5).EditValue),
+                                                                                                 NullToNula(b(6).EditValue), NullToNula(r(6).EditValue), NullToNula(b(7).EditValue), NullToNula(r(7).EditValue),
+                                                                                                 NullToNula(b(8).EditValue), NullToNula(r(8).EditValue), NullToNula(b(9).EditValue), NullToNula(r(9).EditValue),
+                                                                                                 NullToNula(b(10).EditValue), NullToNula(r(10).EditValue), NullToNula(b(11).EditValue), NullToNula(r(11).EditValue), poruka)
+                                                                                 Return poruka
+                                                                             End Function, "KontaBudzetForm-Snimi") Then Exit Sub
         Sviraj("STAVKA")
         PopulateGrid()
         LockBasicWindow(False)

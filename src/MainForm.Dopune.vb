@@ -23,10 +23,7 @@ Partial Public Class MainForm
 
         Dim sMessage As String = String.Empty
         Dim podaci As Byte() = Nothing
-        Dim ws As New CloudRefreshByte.CloudRefreshByteClient
-        ws.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
-        ws.ClientCredentials.UserName.Password = gAutoLoginPassword
-        ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRefreshByte"))
+        Dim ws As CloudRefreshByte.CloudRefreshByteClient = Prijavi(New CloudRefreshByte.CloudRefreshByteClient, "CloudRefreshByte")
         Try
             podaci = ws.Refresh_SkladAkcije(gFirmaGUID, sMessage)
             ws.Close()

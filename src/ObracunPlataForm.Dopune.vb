@@ -32,29 +32,9 @@ Partial Public Class ObracunPlataForm
         GCSta.DataSource = classPlateSTA.PopulateGrid(zaZagID)
     End Sub
 
-    ''' <summary>
-    ''' Runs one payroll operation on SolreRel (Poziv returns the service's message); False, with the
-    ''' message shown, when it throws or answers with a message.
-    ''' </summary>
+    ''' <summary>Runs one payroll operation on SolreRel (Poziv returns the service's message); False when it fails or answers with a message.</summary>
     Private Shared Function Servis(ByVal Poziv As Func(Of SolreRel.SolreRelClient, String), ByVal Opis As String) As Boolean
-        Dim poruka As String
-        Dim ws As SolreRel.SolreRelClient = SolreRelKlijent()
-        Try
-            SetHourGlass(True)
-            poruka = Poziv(ws)
-            ws.Close()
-        Catch ex As Exception
-            ws.Abort()
-            GlobalServiceMessage(Opis, ex.ToString)
-            Return False
-        Finally
-            SetHourGlass(False)
-        End Try
-        If Not String.IsNullOrWhiteSpace(poruka) Then
-            WarningMessage(poruka)
-            Return False
-        End If
-        Return True
+        Return Pozovi(Prijavi(New SolreRel.SolreRelClient, "SolreRel"), Poziv, Opis)
     End Function
 
     ''' <summary>The id of the focused payroll header.</summary>

@@ -36,20 +36,13 @@ Partial Public Class UgovoriODForm
 
     ''' <summary>The service contracts of one year, all months (SolreRel UgovoriOD_PopulateGrid, month 0).</summary>
     Private Sub PopulateGrid(ByVal Godina As Integer)
-        Dim poruka As String = String.Empty
-        Dim ws As SolreRel.SolreRelClient = SolreRelKlijent()
-        Try
-            SetHourGlass(True)
-            Dim ds As DataSet = ws.UgovoriOD_PopulateGrid(gFirmaGUID, Godina, 0, poruka)
-            ws.Close()
-            If ds IsNot Nothing AndAlso ds.Tables.Count > 0 Then GCC.DataSource = ds.Tables(0)
-        Catch ex As Exception
-            ws.Abort()
-            GlobalServiceMessage("UgovoriODForm-PopulateGrid", ex.ToString)
-        Finally
-            SetHourGlass(False)
-        End Try
-        If Not String.IsNullOrWhiteSpace(poruka) Then WarningMessage(poruka)
+        Dim ds As DataSet = Nothing
+        Pozovi(Prijavi(New SolreRel.SolreRelClient, "SolreRel"), Function(ws)
+                                                                    Dim poruka As String = String.Empty
+                                                                    ds = ws.UgovoriOD_PopulateGrid(gFirmaGUID, Godina, 0, poruka)
+                                                                    Return poruka
+                                                                End Function, "UgovoriODForm-PopulateGrid")
+        If ds IsNot Nothing AndAlso ds.Tables.Count > 0 Then GCC.DataSource = ds.Tables(0)
         ButtonsEnabled()
     End Sub
 

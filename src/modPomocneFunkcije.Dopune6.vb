@@ -18,13 +18,41 @@ Partial Module modPomocneFunkcije
         Link.ShowRibbonPreview(Izgled)
     End Sub
 
-    ''' <summary>The client of the payroll service (SolreRel) with the logged-in user.</summary>
-    Friend Function SolreRelKlijent() As SolreRel.SolreRelClient
-        Dim ws As New SolreRel.SolreRelClient
-        ws.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
-        ws.ClientCredentials.UserName.Password = gAutoLoginPassword
-        ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("SolreRel"))
+    ''' <summary>
+    ''' A service client with the logged-in user and the address of the named service, as every
+    ''' caller of the cloud services prepares its client.
+    ''' </summary>
+    Friend Function Prijavi(Of K As System.ServiceModel.ICommunicationObject)(ByVal ws As K, ByVal Servis As String) As K
+        Dim klijent As Object = ws
+        klijent.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        klijent.ClientCredentials.UserName.Password = gAutoLoginPassword
+        klijent.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI(Servis))
         Return ws
+    End Function
+
+    ''' <summary>
+    ''' Runs one call on a service client (Poziv returns the service's message) and closes the client;
+    ''' True when the call went through without a message, otherwise the message, or the failure
+    ''' under Opis, is shown.
+    ''' </summary>
+    Friend Function Pozovi(Of K As System.ServiceModel.ICommunicationObject)(ByVal ws As K, ByVal Poziv As Func(Of K, String), ByVal Opis As String) As Boolean
+        Dim poruka As String
+        Try
+            SetHourGlass(True)
+            poruka = Poziv(ws)
+            ws.Close()
+        Catch ex As Exception
+            ws.Abort()
+            GlobalServiceMessage(Opis, ex.ToString)
+            Return False
+        Finally
+            SetHourGlass(False)
+        End Try
+        If Not String.IsNullOrWhiteSpace(poruka) Then
+            WarningMessage(poruka)
+            Return False
+        End If
+        Return True
     End Function
 
 End Module
