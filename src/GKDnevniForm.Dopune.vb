@@ -118,7 +118,7 @@ Partial Public Class GKDnevniForm
     ''' (Import_XLS_Blagajna); the imports this form has and no button reaches.
     ''' </summary>
     Private Sub PopulateComboOpcije()
-        For Each opcija As String In New String() {"Import CSV...", "Import XLS...", "Import Excel...", "Import Diners...", "Import XLS " & LR(360, 11) & "..."}
+        For Each opcija As String In New String() {"Import CSV...", "Import XLS...", "Import Excel...", "Import Diners...", "Import XLS Blagajna..."}
             comboOpcije.Properties.Items.Add(New DevExpress.XtraEditors.Controls.ImageComboBoxItem(opcija, comboOpcije.Properties.Items.Count, -1))
         Next
     End Sub

@@ -43,7 +43,7 @@ Partial Public Class PutniInoForm
 
     ''' <summary>The captions, as the other travel-order screens set theirs.</summary>
     Private Sub Resursi()
-        Me.Text = myTip & " - " & myTip2
+        Me.Text = myTip
         lblTIP.Text = myTip
         xTP1.Text = LR(281, -1)
         btnNovi.Text = LR(157, 0)
