@@ -34,4 +34,16 @@ Partial Public Class UgovoriODForm
         End If
     End Sub
 
+    ''' <summary>The service contracts of one year, all months (SolreRel UgovoriOD_PopulateGrid, month 0).</summary>
+    Private Sub PopulateGrid(ByVal Godina As Integer)
+        Dim ds As DataSet = Nothing
+        Pozovi(Prijavi(New SolreRel.SolreRelClient, "SolreRel"), Function(ws)
+                                                                    Dim poruka As String = String.Empty
+                                                                    ds = ws.UgovoriOD_PopulateGrid(gFirmaGUID, Godina, 0, poruka)
+                                                                    Return poruka
+                                                                End Function, "UgovoriODForm-PopulateGrid")
+        If ds IsNot Nothing AndAlso ds.Tables.Count > 0 Then GCC.DataSource = ds.Tables(0)
+        ButtonsEnabled()
+    End Sub
+
 End Class
