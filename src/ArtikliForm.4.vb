@@ -308,7 +308,7 @@ Partial Public Class ArtikliForm
             ' it. drArtikal is captured by the lambda and must not be changed after Start.
             ' IsBackground means an unfinished save does not keep the process alive at exit.
             cArt = New classArtikal(Me, Name, Not PozvanIzCjenovnika)
-            snimiThread = New System.Threading.Thread(Sub() UpdateArtikal(cArt, drArtikal))
+            snimiThread = New System.Threading.Thread(Sub() cArt.Snimi(drArtikal))
             snimiThread.Name = "SnimiArtikal"
             snimiThread.IsBackground = True
             snimiThread.Start()

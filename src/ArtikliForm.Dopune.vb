@@ -124,4 +124,202 @@ Partial Public Class ArtikliForm
         lbnCarinskaTarifa.Text = str2
     End Sub
 
+    ''' <summary>The real-estate service groups (grupaReal) in their combo; the index is what is saved.</summary>
+    Private Sub PopulateComboGrupeReal()
+        ComboGrupaUsluge.Properties.Items.Clear()
+        ComboGrupaUsluge.Properties.Items.AddRange(grupaReal)
+    End Sub
+
+    ''' <summary>The real-estate service kinds (vrstaUslugeReal) in their combo; the index is what is saved.</summary>
+    Private Sub PopulateComboVrsteReal()
+        ComboVrstaUslugeReal.Properties.Items.Clear()
+        ComboVrstaUslugeReal.Properties.Items.AddRange(vrstaUslugeReal)
+    End Sub
+
+    ''' <summary>The OLE DB engines of the import panel (0 ACE 14, 1 ACE 12, 2 Jet 4), ACE 12 chosen.</summary>
+    Private Sub PopulateCboACE()
+        Dim dt As New DataTable
+        dt.Columns.Add("DM", GetType(String))
+        dt.Columns.Add("VM", GetType(Int16))
+        dt.Rows.Add("ACE 14", 0S)
+        dt.Rows.Add("ACE 12", 1S)
+        dt.Rows.Add("Jet 4", 2S)
+        With cboAce.Properties
+            .DataSource = dt
+            .ValueMember = "VM"
+            .DisplayMember = "DM"
+            .Columns.Add(New DevExpress.XtraEditors.Controls.LookUpColumnInfo("DM", "DM", 100))
+        End With
+        cboAce.EditValue = 1S
+    End Sub
+
+    ''' <summary>
+    ''' The article's documents (CloudSifrarnici2.Artikli_Doc_PopulateDG) in the documents grid;
+    ''' bPrazno (a new article) empties it.
+    ''' </summary>
+    Private Sub Artilkli_Doc_PopulateDG(ByVal bPrazno As Boolean)
+        GCDocs.DataSource = Nothing
+        If bPrazno Then Exit Sub
+        Dim client As CloudSifrarnici2.CloudSifrarnici2Client = KlijentSifrarnici2()
+        Dim sMessage As String = ""
+        Try
+            Dim ds As DataSet = client.Artikli_Doc_PopulateDG(gFirmaGUID, txtSifra.Text, New classArtikal(txtSifra.Text).PLU_Kase, sMessage)
+            client.Close()
+            If sMessage <> "" Then WarningMessage(sMessage)
+            If ds IsNot Nothing AndAlso ds.Tables.Count > 0 Then GCDocs.DataSource = ds.Tables(0)
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("ArtikliForm-Artilkli_Doc_PopulateDG", ex.ToString)
+        End Try
+    End Sub
+
+    Private Shared Function KlijentSifrarnici2() As CloudSifrarnici2.CloudSifrarnici2Client
+        Dim client As New CloudSifrarnici2.CloudSifrarnici2Client
+        client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        client.ClientCredentials.UserName.Password = gAutoLoginPassword
+        client.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudSifrarnici2"))
+        Return client
+    End Function
+
+    ''' <summary>
+    ''' Loads the article's picture on a background thread (classLoadImage); _retSifra keeps the code
+    ''' asked for, so a late answer for another article is not shown.
+    ''' </summary>
+    Friend Sub RefreshSlikaThreadStart(ByVal Sifra As String)
+        _retSifra = Sifra
+        imgArtikal.Properties.NullText = "Slika se učitava...Molimo sačekajte..."
+        RefreshSlikaThread = New Threading.Thread(AddressOf New classLoadImage(Me, Sifra).RefreshSlika) With {.Name = "SlikaRefesh", .IsBackground = True}
+        RefreshSlikaThread.Start()
+    End Sub
+
+    ''' <summary>
+    ''' The picture from classLoadImage, on the form's thread. Setting it raises ImageChanged, so the
+    ''' changed flag is cleared after, or the article would save its picture again.
+    ''' </summary>
+    Friend Sub RefreshSlikaThreadEnd(ByVal MyMessage As String, ByVal RetSifra As String, ByVal ms As MemoryStream)
+        If MyMessage <> "" Then
+            MsgBox("ERROR: Load Slika:" & MyMessage)
+        ElseIf RetSifra = _retSifra AndAlso ms IsNot Nothing AndAlso ms.Length > 0 Then
+            imgArtikal.Image = Image.FromStream(ms)
+        End If
+        imgArtikal.Properties.NullText = LR(2073, -1)
+        If RefreshSlikaThread.IsAlive Then RefreshSlikaThread.Abort()
+        bSlikaPromjenjena = False
+    End Sub
+
+    ''' <summary>The articles without turnover, painted by GView_RowStyle.</summary>
+    Private artikliBezPrometa As New HashSet(Of String)
+
+    ''' <summary>
+    ''' Marks the articles that have no turnover: CloudRMServisi3.Oboji_BezPrometa lists the codes
+    ''' with turnover (RMS_SIFRA; warehouse 0, all of them, as the article list is not one
+    ''' warehouse's), every other article of the grid is painted LightSalmon.
+    ''' </summary>
+    Private Sub Oboji_BezPrometa()
+        Dim CloudService As New CloudRMServisi3.CloudRMServisi3Client
+        CloudService.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        CloudService.ClientCredentials.UserName.Password = gAutoLoginPassword
+        CloudService.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRMServisi3"))
+        Dim DT As DataTable
+        Try
+            DT = CloudService.Oboji_BezPrometa(gFirmaGUID, 0).Tables(0)
+            CloudService.Close()
+        Catch ex As Exception
+            CloudService.Abort()
+            GlobalServiceMessage("ArtikliForm_ObojiBezPrometa", ex.ToString)
+            Exit Sub
+        End Try
+        Dim sPrometom As New HashSet(Of String)(From r As DataRow In DT.Rows Select NullToPrazno(r("RMS_SIFRA")))
+        artikliBezPrometa = New HashSet(Of String)(From r As DataRow In DTArt.Rows Where Not sPrometom.Contains(NullToPrazno(r("ART_SIFRA"))) Select NullToPrazno(r("ART_SIFRA")))
+        DT.Dispose()
+        GView.RefreshData()
+    End Sub
+
+    Private Sub GView_RowStyle(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowStyleEventArgs) Handles GView.RowStyle
+        If isLoadingBoje OrElse e.RowHandle < 0 Then Exit Sub
+        If artikliBezPrometa.Contains(NullToPrazno(GView.GetRowCellValue(e.RowHandle, colART_SIFRA))) Then
+            e.Appearance.BackColor = Color.LightSalmon
+            e.Appearance.BackColor2 = Color.LightSalmon
+        End If
+    End Sub
+
+    ''' <summary>Opens the Excel import for articles (RMUpitnaImportExcel, sender tblArtikli).</summary>
+    Private Sub Import_Excel_Novi()
+        Using eForm As New RMUpitnaImportExcel With {.mySkladiste = 0, .myVS = 0, .myZagID = 0,
+                                                     .myKonvencija = "Za definiciju kolona kliknite na ?",
+                                                     .myPosiljalac = "tblArtikli"}
+            eForm.CallBackExcel = AddressOf Import_Excel_Novi_CallBack
+            eForm.ShowDialog(Me)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Sends the sheet to CloudSifrarnici2.Artikli_ImportExcel_Novi (Nacin 0 append, 1 update).
+    ''' ART_SIFRA is always needed and ART_NAZIV for append, as the import dialog's help says; then
+    ''' the article cache and the grid are reloaded.
+    ''' </summary>
+    Private Sub Import_Excel_Novi_CallBack(ByVal DT As DataTable, ByVal Nacin As String)
+        If DT Is Nothing OrElse DT.Rows.Count = 0 OrElse DT.Columns.Count < 2 Then Exit Sub
+        For Each kolona As String In If(CShort(Nacin) = 0, {"ART_SIFRA", "ART_NAZIV"}, {"ART_SIFRA"})
+            If Not DT.Columns.Contains(kolona) Then
+                MsgBox("Ne postoji kolona " & kolona, MsgBoxStyle.Exclamation, "UPOZORENJE")
+                Exit Sub
+            End If
+        Next
+        Dim ds As New DataSet("ExportSimple")
+        ds.Tables.Add(DT)
+        PosaljiArtikliServisu(Function(client) client.Artikli_ImportExcel_Novi(gFirmaGUID, ds, CShort(Nacin)), "ArtikliForm-Import_Excel_Novi")
+    End Sub
+
+    ''' <summary>The grid's rows (its filter) with the columns it shows, to Excel (ExportToExcelForm).</summary>
+    Private Sub Export_Excel_Novi()
+        Dim dt As DataTable = dvMain.ToTable()
+        For Each kolona As DevExpress.XtraGrid.Columns.GridColumn In GView.Columns
+            If kolona.VisibleIndex < 0 AndAlso dt.Columns.Contains(kolona.FieldName) Then dt.Columns.Remove(kolona.FieldName)
+        Next
+        dt.AcceptChanges()
+        Dim frm As New ExportToExcelForm With {.myFileName = "Export_Artikli", .inDT = dt}
+        frm.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Deactivates the selected articles on the service (CloudSifrarnici2.Artikli_DeaktiviranSelektirane,
+    ''' their till PLUs comma-separated, as PomocniDokumentiForm joins PLUs).
+    ''' </summary>
+    Private Sub DeaktivirajSelektirane()
+        Dim plu As New List(Of String)
+        For Each h As Integer In GView.GetSelectedRows()
+            If h >= 0 Then plu.Add(NullToPrazno(GView.GetRowCellValue(h, colART_POS_PLUKASE)))
+        Next
+        If plu.Count = 0 Then Exit Sub
+        PosaljiArtikliServisu(Function(client) client.Artikli_DeaktiviranSelektirane(gFirmaGUID, String.Join(",", plu)), "ArtikliForm-DeaktivirajSelektirane")
+    End Sub
+
+    ''' <summary>
+    ''' Runs one change of many articles on CloudSifrarnici2; a message back is shown and nothing
+    ''' else happens, an empty one reloads the article cache and the grid.
+    ''' </summary>
+    Private Sub PosaljiArtikliServisu(ByVal poziv As Func(Of CloudSifrarnici2.CloudSifrarnici2Client, String), ByVal mjesto As String)
+        SetHourGlass(True)
+        Dim client As CloudSifrarnici2.CloudSifrarnici2Client = KlijentSifrarnici2()
+        Dim msg As String
+        Try
+            msg = poziv(client)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            SetHourGlass(False)
+            GlobalServiceMessage(mjesto, ex.ToString)
+            Exit Sub
+        End Try
+        If msg <> "" Then
+            SetHourGlass(False)
+            WarningMessage(msg)
+            Exit Sub
+        End If
+        classArtikal.QueueArtikli(1)
+        PopulateGrid()
+        SetHourGlass(False)
+    End Sub
+
 End Class

@@ -101,4 +101,35 @@ Partial Public Class PartneriForm
         Return Math.Round(broj, decimala)
     End Function
 
+    ''' <summary>The address label (ALFiskAdresarReport) of the focused partner; isDirect prints without a preview.</summary>
+    Private Sub Printaj_Adresu(ByVal isDirect As Boolean)
+        If GView.FocusedRowHandle < 0 Then Exit Sub
+        PrintajAdresuPartnera(NullToPrazno(GView.GetFocusedRowCellValue(colP_SIFRA)), isDirect)
+    End Sub
+
+    ''' <summary>The address labels of every partner the grid shows, one after another.</summary>
+    Private Sub Printaj_Adrese(ByVal isDirect As Boolean)
+        For i As Integer = 0 To GView.RowCount - 1
+            PrintajAdresuPartnera(NullToPrazno(GView.GetRowCellValue(i, colP_SIFRA)), isDirect)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' One partner's name, street and ZIP with city (its record) on the address report, as
+    ''' FiskalizacijaForm prints an address; no contract or device number here.
+    ''' </summary>
+    Private Sub PrintajAdresuPartnera(ByVal Sifra As String, ByVal isDirect As Boolean)
+        If Sifra = "" Then Exit Sub
+        Dim alat As DevExpress.XtraReports.UI.ReportPrintTool
+        Using p As New classPartneri(Sifra)
+            alat = New DevExpress.XtraReports.UI.ReportPrintTool(New ALFiskAdresarReport(p.Naziv, p.Ulica, p.Zip & " " & p.GradIme, "", "", ""), False)
+        End Using
+        If isDirect Then
+            alat.Print()
+        Else
+            alat.ShowRibbonPreview()
+            alat.PreviewRibbonForm.BringToFront()
+        End If
+    End Sub
+
 End Class

@@ -43,4 +43,13 @@ Partial Public Class PrijenosniceForm
         Return client
     End Function
 
+    ''' <summary>The services of Servisi by name.</summary>
+    Private Enum PrijemniceServis As Short
+        ''' <summary>
+        ''' The FEFO union of the note's lines: Servisi case 7 (Union_FEFO), which cm_FEFOUnion, the
+        ''' menu twin of btnFEFOUnion2 with the same caption, runs; FaktureForm's pair also does one thing.
+        ''' </summary>
+        FEFOStorno = 7
+    End Enum
+
 End Class

@@ -138,7 +138,7 @@ Partial Public Class PrijenosniceForm
     Private clSta As classRMSta
     Private cPartner As classPartneri
     Private myArtikalStruktura As modConstants.ArtikalStruktura
-    Dim MySobaID As Guid
+    Dim MySobaID As Integer
 
     ''' <summary>
     ''' Like the other Thread fields, this one is Nothing until it is created and can be started

@@ -109,7 +109,7 @@ Public Class SVPostavkeForm
         Dim dataTable As DataTable
 
         'VELEPRODAJA
-        dataTable = classSklad.PopulateLookupSklad(1)
+        dataTable = classSklad.PopulateLookupSklad(1, -1)
 
         cboKontoVeleprodaje.Properties.DataSource = dataTable
         cboKontoVeleprodaje.Properties.ValueMember = "SKL_ID"
@@ -121,7 +121,7 @@ Public Class SVPostavkeForm
         dataTable.Dispose()
 
         'MALOPRODAJA
-        dataTable = classSklad.PopulateLookupSklad(2)
+        dataTable = classSklad.PopulateLookupSklad(2, -1)
 
         cboKontoMaloprodaje.Properties.DataSource = dataTable
         cboKontoMaloprodaje.Properties.ValueMember = "SKL_ID"
@@ -133,7 +133,7 @@ Public Class SVPostavkeForm
         dataTable.Dispose()
 
         'STARI DIJELOVI
-        dataTable = classSklad.PopulateLookupSklad(0)
+        dataTable = classSklad.PopulateLookupSklad(0, -1)
 
         cboKontoStariDjelovi.Properties.DataSource = dataTable
         cboKontoStariDjelovi.Properties.ValueMember = "SKL_ID"
