@@ -5,10 +5,10 @@ Partial Module modPomocneFunkcije
     ''' <summary>
     ''' The kinds of contract template (UT_TIP, VM) with the name of the screen that prints with
     ''' them (DM): 0, where a new template starts (UgovoriTemplateSingle), as "other" (LR 283, the
-    ''' caption RealUgovoriForm gives "Ostalo"), and the numbers its callers hand UgovoriTempleMedju
-    ''' as myPrint_Tip (PartneriForm 1,
-    ''' UgovoriODForm 2, UgovoriTenderiForm 3 for sales and 4 for purchases, RMNarudzbeKupacaForm 5,
-    ''' NarudzbeDobavForm 6), each named by the caption of its menu item or window.
+    ''' caption RealUgovoriForm gives "Ostalo"), and the numbers the callers hand UgovoriTempleMedju
+    ''' as myPrint_Tip: PartneriForm 1, UgovoriODForm 2, UgovoriTenderiForm 3 for sales and 4 for
+    ''' purchases, RMNarudzbeKupacaForm 5, NarudzbeDobavForm 6; each named by the caption of its
+    ''' menu item or window.
     ''' </summary>
     Friend Function GetUgovorTemplateTipDT() As DataTable
         Dim dt As New DataTable("UgovorTemplateTip")
