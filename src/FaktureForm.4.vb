@@ -336,7 +336,7 @@ Partial Public Class FaktureForm
         '================================
         ' snimanje zaglavlja resetiranje varijabli
         '===============================
-        Dim zg As New classRMSnimiZagAsync(True, clZag)
+        Dim zg As New classRMSnimiZagAsync(True, clZag, "", "")
         With zg
             .oldID = zagid
 

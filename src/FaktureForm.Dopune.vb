@@ -307,4 +307,133 @@ Partial Public Class FaktureForm
         comboInfoArtikla.SelectedIndex = 1
     End Sub
 
+    ''' <summary>
+    ''' Reads the focused invoice (the first data row under a focused group row) into clZag and
+    ''' its header editors, the inverse of SnimiZaglavlje, as RMNarudzbeKupacaForm does.
+    ''' </summary>
+    Private Sub LoadZaglavlje()
+        If GVZag.IsGroupRow(GVZag.FocusedRowHandle) Then
+            zagid = GVZag.GetRowCellValue(GVZag.GetDataRowHandleByGroupRowHandle(GVZag.FocusedRowHandle), colRMZ_ID)
+        Else
+            zagid = GVZag.GetFocusedRowCellValue(colRMZ_ID)
+        End If
+        myFazRowIndex = GVZag.LocateByValue(0, colRMZ_ID, zagid)
+
+        clZag = New classRMZag(zagid)
+        With clZag
+            txtBroj.Text = .P03_RMZ_DOK
+            deDatum.EditValue = .P04_RMZ_DATDOK
+            txtObrJed.Text = NullToPrazno(.P08_RMZ_OBRJED)
+            If vrstaDokumenta = VrsteDokumenata.MaloprodajneFakture Or
+                        vrstaDokumenta = VrsteDokumenata.ProizvodneFakture Or
+                        vrstaDokumenta = VrsteDokumenata.VeleprodajneFakture Then
+                ComboVrstaFakture.EditValue = .P10_RMZ_PodVD
+            End If
+            txtNapomena.Text = .P12_RMZ_NAPOMENA
+            txtKupac.Text = .P13_RMZ_PARTNER
+            txtKontoPar.Text = .P14_RMZ_KONTOPAR
+            txtPrimalac.Text = .P15_RMZ_PRIMALAC
+            txtPrimalacOpis.Text = .P16_RMZ_PRIMALACOPIS
+            deDPO.EditValue = .P17_RMZ_DPO
+            txtDpoDani.Text = DateDiff(DateInterval.Day, .P04_RMZ_DATDOK, .P17_RMZ_DPO)
+            ceStatVrijednostIzvoza.EditValue = .P19_RMZ_STATVRIJEDNOST
+            txtOtpremnica.Text = .P24_RMZ_DOKPRATECI
+            deDatumOtpreme.EditValue = MinDatumToNothing(.P25_RMZ_DATDOKPRATECI)
+            txtBF.Text = .P26_RMZ_BF
+            txtRF.Text = .P27_RMZ_RF
+            txtOznaka.Text = NullToPrazno(.P33_RMZ_POS_SIFRAOSIGURANJA)
+            If isRealEstate Then
+                txtRMZ_MJESEC_PUMPA.Text = .P34_RMZ_MJESEC_PUMPA
+                txtRMZ_GODINA_PISTOLJ.Text = .P35_RMZ_GODINA_PISTOLJ
+                cboRMZ_POS_STATUS.SelectedIndex = .P30_RMZ_POS_STATUS
+            End If
+            LookUpValuta.EditValue = .P40_RMZ_VALUTA
+            cboNacinIsporuke.SelectedIndex = .P42_RMZ_ISPORUKA_NACIN
+            cboStatusIsporuke.SelectedIndex = .P43_RMZ_ISPORUKA_STATUS
+            ceBesplatnaIsporuka.Checked = .P44_RMZ_ISPORUKA_BESPLATNA
+            txtBrojIsporuke.Text = .P45_RMZ_ISPORUKA_BROJ
+            txtVozac.Text = NullToPrazno(.P47_RMZ_VOZAC)
+            txtNarudzba.Text = NullToPrazno(.P48_RMZ_NARUDZBA)
+            deDatumNarudzbe.EditValue = MinDatumToNothing(.P49_RMZ_DATNARUDZBE)
+        End With
+
+        If txtObrJed.Text <> "" Then
+            lbnObrJed.Text = classObrJed.GetObrJedNaziv(txtObrJed.Text)
+        Else
+            lbnObrJed.Text = ""
+        End If
+        lbnKupac.Text = NullToPrazno(GVZag.GetFocusedRowCellValue(colPARTNERNAZIV))
+
+        ' The tender list depends on the date and the customer, so it is filled before the stored
+        ' contract is selected in it.
+        PopulateLookupTenderi(clZag.P04_RMZ_DATDOK, clZag.P13_RMZ_PARTNER)
+        GLETenderi.EditValue = clZag.P36_RMZ_REAL_UGOVORID
+    End Sub
+
+    ''' <summary>
+    ''' Moves the selected invoices (or the focused one) to a date the user types, through the
+    ''' service operation PromjeniDatumFakrPred, and reloads the headers.
+    ''' </summary>
+    Private Sub PromjenaDatuma()
+        If GVZag.FocusedRowHandle < 0 Then Exit Sub
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
+            OpcijaNijeDostupnaUOffLine()
+            Exit Sub
+        End If
+
+        Dim unos As String = InputBox(LR(261, -1), Me.Text, FMDT(Now, DateFormat.ShortDate))
+        If Not IsDate(unos) Then Exit Sub
+
+        Dim niz As String = String.Empty
+        For Each rh As Integer In GVZag.GetSelectedRows
+            If rh < 0 Then Continue For
+            If niz = String.Empty Then
+                niz = CStr(GVZag.GetRowCellValue(rh, colRMZ_ID))
+            Else
+                niz = niz & "," & CStr(GVZag.GetRowCellValue(rh, colRMZ_ID))
+            End If
+        Next
+        If niz = String.Empty Then niz = CStr(GVZag.GetFocusedRowCellValue(colRMZ_ID))
+
+        Dim sMessage As String = String.Empty
+        Dim client As New CloudRM5.CloudRM5Client
+        client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        client.ClientCredentials.UserName.Password = gAutoLoginPassword
+        client.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRM5"))
+        Try
+            sMessage = client.PromjeniDatumFakrPred(gFirmaGUID, niz, CDate(unos))
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage(Me.Name & "-PromjenaDatuma", ex.ToString)
+            Exit Sub
+        End Try
+        If Not String.IsNullOrEmpty(sMessage) Then WarningMessage(sMessage)
+
+        PopulateGridZaglavlja()
+    End Sub
+
+    ''' <summary>
+    ''' The addresses chosen in SlanjeEmailaCCForm for the electronic invoice, with the focused
+    ''' invoice's partner as the partner code of the mail (the form itself passes none), as
+    ''' SlanjeEmailaCCCallback does for the plain e-mail.
+    ''' </summary>
+    Private Sub SlanjeEmailaCCCallbackElektornska(OsnovniEMail As String, Emailovi As String, Ponovi As String, PartnerID As String)
+        SlanjeEmaila_bez_i_sa_CC_Elektonska(OsnovniEMail, Emailovi, Ponovi, NullToPrazno(GVZag.GetFocusedRowCellValue(colRMZ_PARTNER)))
+    End Sub
+
+    ''' <summary>
+    ''' The title (kept in NaslovForme for the list print header) from the menu captions that open
+    ''' the screen: invoices LR(75), pro-formas LR(76).
+    ''' </summary>
+    Private Sub Resursi()
+        Select Case vrstaDokumenta
+            Case VrsteDokumenata.VeleprodajniPredracuni, VrsteDokumenata.MaloprodajniPredracuni, VrsteDokumenata.ProizvodniPredracuni
+                NaslovForme = LR(76, -1)
+            Case Else
+                NaslovForme = LR(75, -1)
+        End Select
+        Me.Text = NaslovForme
+    End Sub
+
 End Class

@@ -478,11 +478,11 @@ Partial Public Class OstaliForm
         ' is fixed for this run even if the box changes later.
         populateThread = New Threading.Thread(Sub()
                                                   Dim xClassRez = New classRMZag With {.ClientForm = Me,
-                                                                                       .CallClientCallback = New PravilaIzvodaDelegat(AddressOf PopulateGridZagPrekoKlaseCallBack),
+                                                                                       .CallClientCallback = New PravilaIzvodaDelegat(Sub(dt) PopulateGridZagPrekoKlaseCallBack(dt, "")),
                                                                                        .P01_RMS_VD = _vrstaDokumenta,
-                                                                                       .P06_RMS_DDC = _ddcBroj,
+                                                                                       .P06_RMS_DDC = xStatusDataAccess,
                                                                                        .P10_RMZ_DAT_Datum = xDatumInt,
-                                                                                       .P13_RMZ_DDC = _ddcGodina}
+                                                                                       .P13_RMZ_DDC = xGodinaInt}
                                                   xClassRez.PopulateGridZagPrekoKlaseThread()
                                               End Sub)
         populateThread.IsBackground = True
