@@ -12,4 +12,80 @@ Partial Public Class FUFaktureForm
         End Set
     End Property
 
+    ''' <summary>
+    ''' The year box: the journal of the current year and the journal of earlier years (the two
+    ''' entries cboGodina_EditValueChanged tells apart), then, online, the years that hold service
+    ''' invoices of this kind.
+    ''' </summary>
+    Private Sub PopulateCboGodina()
+        If xDTGodine Is Nothing Then xDTGodine = New DataTable("Godine")
+        GodineThread = PopuniCboGodina(Me, cboGodina, xDTGodine, myVrstaDokumenta, AddressOf DisplayDataGodine, bDodaoGodineKol,
+                                       "Dnevnik (Tekuća godina)", "Dnevnik (Tekuća godina)", "Dnevnik (Prethodne godine)", "Dnevnik (Prethodne godine)")
+    End Sub
+
+    Friend Sub DisplayDataGodine(ByVal myDT As DataTable)
+        xDTGodine.Merge(myDT)
+    End Sub
+
+    ''' <summary>
+    ''' The invoice headers of the warehouse at once (classRMZag.PopulateGridZagFakt): both journal
+    ''' entries load the journal (kind 0), a year its archive (kind 2), as FaktureForm's year box
+    ''' does; the first header is focused.
+    ''' </summary>
+    Private Sub PopulateGridZaglavlja()
+        SetHourGlass(True)
+        Dim tip As Short = 0
+        Dim godina As Short = 0
+        If myPRIKAZ <> 0 AndAlso IsNumeric(cboGodina.EditValue) Then
+            tip = 2
+            godina = CShort(cboGodina.EditValue)
+        End If
+        dtZag = classRMZag.PopulateGridZagFakt(CStr(mySklad), CShort(myVrstaDokumenta), tip, godina, 0)
+        GCZag.DataSource = dtZag
+        GVZag.ClearSelection()
+        If dtZag.Rows.Count > 0 Then
+            GVZag.FocusedRowHandle = 0
+            GVZag.SelectRow(0)
+        End If
+        SetHourGlass(False)
+    End Sub
+
+    ''' <summary>The lines of one invoice (classRMSta.PopulateGridStaFakt) in both line grids, the first focused.</summary>
+    Private Sub PopulateGridStavke(ByVal ZagID As Integer)
+        dtSta = classRMSta.PopulateGridStaFakt(ZagID)
+        GCSta.DataSource = dtSta
+        GCSta2.DataSource = dtSta
+        GVSta.ClearSelection()
+        If dtSta.Rows.Count > 0 Then
+            GVSta.FocusedRowHandle = 0
+            GVSta.SelectRow(0)
+        End If
+    End Sub
+
+    Private Sub ButtonsEnabled()
+        OmoguciDugmadDokumenta(myPRIKAZ = 0, GVZag.RowCount > 0, GVSta.RowCount > 0, btnNovoZaglavlje, btnIzmjeniZaglavlje, btnNovaStavka, btnIzmjeniStavku, btnKnjizi, btnPrint)
+    End Sub
+
+    ''' <summary>
+    ''' Starts a new line of the focused invoice: cleared editors, a new clSta under a temporary
+    ''' id. From the button (pritisnutoJeDugme) the line panel opens as well; ViseArtikalaCallback
+    ''' calls it without, between its saved lines.
+    ''' </summary>
+    Private Sub NovaStavka(ByVal pritisnutoJeDugme As Boolean)
+        If pritisnutoJeDugme AndAlso Not btnNovaStavka.Enabled Then Exit Sub
+        If GVZag.FocusedRowHandle < 0 Then Exit Sub
+        zagID = GVZag.GetFocusedRowCellValue(colID)
+        ClearStavke()
+        If pritisnutoJeDugme Then LockBasicWindow(2)
+        isNew = True
+        clSta = New classRMSta()
+        staID = NewInt()
+        txtSifra.Focus()
+    End Sub
+
+    ''' <summary>The answer of classRMSnimiZagAsync for a saved header.</summary>
+    Friend Sub SnimiZagEnd(ByVal OldID As Integer, ByVal newID As Integer, ByVal sMessage As String)
+        If ZavrsiSnimanjeReda(GVZag, colID, OldID, newID, sMessage) Then btnNovaStavka.Enabled = True
+    End Sub
+
 End Class

@@ -49,39 +49,7 @@ Partial Public Class FaktureForm
     ''' </summary>
     Private Sub PopulateCboGodina()
         If xDTGodine Is Nothing Then xDTGodine = New DataTable("Godine")
-        xDTGodine.Columns.Clear()
-        xDTGodine.Rows.Clear()
-
-        xDTGodine.Columns.Add("DD", GetType(String))
-        xDTGodine.Columns.Add("Naziv", GetType(String))
-
-        Dim dr_godine As DataRow = xDTGodine.NewRow
-        dr_godine("DD") = "Dnevnik"
-        dr_godine("Naziv") = LR(2098)
-        xDTGodine.Rows.Add(dr_godine)
-
-        If gOnlineOffLine = 1 Then
-            Dim cg As New classRMZag
-            cg.ClientForm = Me
-            cg.P09_RMZ_VD = vrstaDokumenta
-            cg.CallClientCallback = AddressOf DisplayDataGodine
-            GodineThread = New System.Threading.Thread(AddressOf cg.PopulateCBOGodina)
-            GodineThread.Name = "Godine"
-            GodineThread.IsBackground = True
-            GodineThread.Start()
-        End If
-
-        cboGodina.Properties.DataSource = xDTGodine
-        cboGodina.Properties.ValueMember = "DD"
-        cboGodina.Properties.DisplayMember = "Naziv"
-
-        ' The display column is added only once, however many times the list is refilled.
-        If Not bDodaoGodineKol Then
-            cboGodina.Properties.Columns.Add(New DevExpress.XtraEditors.Controls.LookUpColumnInfo("Naziv", "Naziv", 70))
-            bDodaoGodineKol = True
-        End If
-
-        cboGodina.EditValue = "Dnevnik"
+        GodineThread = PopuniCboGodina(Me, cboGodina, xDTGodine, vrstaDokumenta, AddressOf DisplayDataGodine, bDodaoGodineKol, "Dnevnik", LR(2098))
     End Sub
 
     Friend Sub DisplayDataGodine(myDT As DataTable)
@@ -167,22 +135,7 @@ Partial Public Class FaktureForm
     ''' of the journal) nothing is added or changed.
     ''' </summary>
     Private Sub ButtonsEnabled(ByVal myPozivalac As String)
-        Dim imaZag As Boolean = GVZag.RowCount > 0
-        Dim imaSta As Boolean = GVSta.RowCount > 0
-        If myPRIKAZ = 0 Then
-            btnNovoZaglavlje.Enabled = True
-            btnIzmjeniZaglavlje.Enabled = imaZag
-            btnNovaStavka.Enabled = imaZag
-            btnIzmjeniStavku.Enabled = imaSta
-            btnKnjizi.Enabled = imaSta
-        Else
-            btnNovoZaglavlje.Enabled = False
-            btnIzmjeniZaglavlje.Enabled = False
-            btnNovaStavka.Enabled = False
-            btnIzmjeniStavku.Enabled = False
-            btnKnjizi.Enabled = False
-        End If
-        btnPrint.Enabled = imaSta
+        OmoguciDugmadDokumenta(myPRIKAZ = 0, GVZag.RowCount > 0, GVSta.RowCount > 0, btnNovoZaglavlje, btnIzmjeniZaglavlje, btnNovaStavka, btnIzmjeniStavku, btnKnjizi, btnPrint)
     End Sub
 
     ''' <summary>

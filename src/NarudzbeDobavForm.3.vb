@@ -356,7 +356,7 @@ Partial Public Class NarudzbeDobavForm
         clAsync = New classRMAsync(Me, Me.Name, "Zag")
         ' The lambda captures the years computed above. The table is handed back through
         ' PopulateGridZagPrekoKlaseCallBack, which also assigns dtZag.
-        populateThread = New Thread(Sub() dtZag = classRMZag.PopulateGridZagNarKupacaAs(cGodDo:=godDo, cGodOd:=godOd, nTipGodina:=nTipGodina, vrstaDOK:=CType(cboVrstaDok.EditValue, Integer)))
+        populateThread = New Thread(Sub() dtZag = classRMZag.PopulateGridZagNarKupacaAs(cGodDo:=godDo, cGodOd:=godOd, nTipGodina:=nTipGodina, vrstaDOK:=CType(_vrstaDokumenta, Integer)))
         ' As a background thread, the load does not keep the process alive if the form is closed
         ' mid-load.
         populateThread.IsBackground = True

@@ -37,4 +37,175 @@ Partial Public Class NarudzbeDobavForm
         End If
     End Sub
 
+    ''' <summary>The combos Load fills: the delivery statuses (the only list of this screen that nothing else fills).</summary>
+    Private Sub PopulateComboBoxova()
+        PopulateCboStatusIsporuke()
+    End Sub
+
+    ''' <summary>
+    ''' Writes the header editors into clZag (the inverse of LoadZaglavlje) and saves it on a
+    ''' background thread (classRMSnimiZagAsync, which answers in SnimiZagEnd); the grid shows the
+    ''' header at once under the temporary zagid. The number, date and supplier are required.
+    ''' </summary>
+    Private Function SnimiZaglavlje() As Boolean
+        Dim sGreska As String = String.Empty
+        Dim ctlGreska As Control = Nothing
+        For Each par As KeyValuePair(Of Control, DevExpress.XtraEditors.LabelControl) In {
+                New KeyValuePair(Of Control, DevExpress.XtraEditors.LabelControl)(txtBroj, lblBroj),
+                New KeyValuePair(Of Control, DevExpress.XtraEditors.LabelControl)(deDatum, lblDatum),
+                New KeyValuePair(Of Control, DevExpress.XtraEditors.LabelControl)(txtDobavljac, lblDobavljac)}
+            If String.IsNullOrWhiteSpace(par.Key.Text) Then
+                If ctlGreska Is Nothing Then
+                    sGreska = LR(176) & vbNewLine
+                    ctlGreska = par.Key
+                End If
+                sGreska &= " - " & par.Value.Text & vbNewLine
+            End If
+        Next
+        If ctlGreska IsNot Nothing Then
+            WarningMessage(sGreska & vbNewLine & LR(352))
+            ctlGreska.Focus()
+            Return False
+        End If
+
+        With clZag
+            .P01_RMZ_ID = zagid
+            .P02_RMZ_SKLADISTE = NullToNula(LookUpSkladista.EditValue)
+            .P03_RMZ_DOK = txtBroj.Text
+            .P04_RMZ_DATDOK = deDatum.EditValue
+            .P08_RMZ_OBRJED = txtObrJed.Text
+            .P09_RMZ_VD = _vrstaDokumenta
+            .P11_RMZ_OTAC_ID = If(isNew, 0, CInt(NullToNula(GVZag.GetFocusedRowCellValue(colRMZ_OTAC_ID))))
+            .P12_RMZ_NAPOMENA = txtNapomena.Text
+            .P13_RMZ_PARTNER = txtDobavljac.Text
+            .P17_RMZ_DPO = deDatum.EditValue
+            .P24_RMZ_DOKPRATECI = txtOrderNo.Text
+            .P25_RMZ_DATDOKPRATECI = If(deOrderDate.EditValue Is Nothing, Date.MinValue, deOrderDate.EditValue)
+            .P36_RMZ_REAL_UGOVORID = CInt(NullToNula(GLETenderi.EditValue))
+            .P37_RMZ_KNJIZENO = False
+            .P40_RMZ_VALUTA = LookUpValuta.EditValue
+            .P41_RMZ_USERID = New Guid(GetUser.UserID)
+            .P43_RMZ_ISPORUKA_STATUS = cboStatusIsporuke.SelectedIndex
+            .P48_RMZ_NARUDZBA = txtVezaNarKupca.Text
+            .F08_OBRJEDNAZIV = lbnObrJed.Text
+            .F13_PARTNERNAZIV = lbnDobavljac.Text
+        End With
+
+        Dim snimi As New classRMSnimiZagAsync(Me, isNew, clZag, Me.Name.ToLower, "", "")
+        snimi.iTip = 0
+        snimi.oldID = zagid
+        SnimiZagThread = New Threading.Thread(AddressOf snimi.SnimiZag)
+        SnimiZagThread.Name = "SnimiRMZag"
+        SnimiZagThread.IsBackground = True
+        SnimiZagThread.Start()
+
+        If isNew Then
+            isLoading = True
+            dtZag.Rows.Add(clZag.DodajDataRow(clZag, dtZag.NewRow))
+            isLoading = False
+            GCZag.RefreshDataSource()
+            myFazRowIndex = GVZag.LocateByValue(0, colRMZ_ID, zagid)
+            GVZag.FocusedRowHandle = myFazRowIndex
+        Else
+            clZag.IzmjeniDataRow(clZag, GVZag.GetDataRow(myFazRowIndex))
+        End If
+        Return True
+    End Function
+
+    ''' <summary>The answer of classRMSnimiZagAsync for a header saved by SnimiZaglavlje.</summary>
+    Friend Sub SnimiZagEnd(ByVal OldID As Integer, ByVal newID As Integer, ByVal sMessage As String)
+        If ZavrsiSnimanjeReda(GVZag, colRMZ_ID, OldID, newID, sMessage) Then btnNovaStavka.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Writes the line editors into clSta (the inverse of LoadStavku: ordered quantity in
+    ''' POS_UDIOZAVODA, confirmed in IZLAZ, claimed in ZAVISNI_NIV, currency price in FC) and saves
+    ''' it on a background thread (classRMSnimiStaAsync, which answers in SnimiStaEnd). The caller
+    ''' puts the line in the grid. An item and a quantity are required.
+    ''' </summary>
+    Private Function SnimiStavku() As Boolean
+        If String.IsNullOrWhiteSpace(txtSifra.Text) OrElse String.IsNullOrEmpty(lbnSifra.Text) Then
+            WarningMessage(LR(176) & vbNewLine & " - " & lblSifra.Text & vbNewLine & vbNewLine & LR(352))
+            txtSifra.Focus()
+            Return False
+        End If
+        If CDec(ceKolicina.EditValue) = 0D Then
+            WarningMessage(LR(176) & vbNewLine & " - " & lblKolicina.Text & vbNewLine & vbNewLine & LR(352))
+            ceKolicina.Focus()
+            Return False
+        End If
+
+        With clSta
+            .P01_RMS_ID = staid
+            .P02_RMZ_ID = zagid
+            .P03_RMS_SIFRA = txtSifra.Text
+            .P05_RMS_IZLAZ = cePotvrdjeno.EditValue
+            .P06_RMS_UNESENIBARKOD = myUneseniBarkod
+            .P07_RMS_FC = ceCijenaValuta.EditValue
+            .P08_RMS_ZAVISNI_NIV = ceReklamirano.EditValue
+            .P09_RMS_NC = ceCijenaKM.EditValue
+            .P10_RMS_MARZA = _Marza
+            .P33_RMS_DODATNIOPIS = txtDodatniOpis.Text
+            .P35_RMS_POS_UDIOZAVODA = ceKolicina.EditValue
+            .P39_RMS_USERID = New Guid(GetUser.UserID)
+            .P40_RMS_DATUM_VRIJEME = Now
+            .F03_ART_NAZIV = myArtikalStruktura.Naziv
+            .F03_ART_KATBR = myArtikalStruktura.KatBr
+            .F03_ART_JM = myArtikalStruktura.JM
+            .F03_ART_GRUPA = myArtikalStruktura.GrupaID
+            .F03_AGP_NAZIV = myArtikalStruktura.GrupaNaziv
+        End With
+
+        Dim snimi As New classRMSnimiStaAsync(Me, isNew, String.Empty, clSta, Me.Name)
+        snimi.iTip = 0
+        snimi.oldID = staid
+        SnimiStaThread = New Threading.Thread(AddressOf snimi.SnimiSta)
+        SnimiStaThread.Name = "SnimiRMSta"
+        SnimiStaThread.IsBackground = True
+        SnimiStaThread.Start()
+        Return True
+    End Function
+
+    ''' <summary>The answer of classRMSnimiStaAsync for a line saved by SnimiStavku.</summary>
+    Friend Sub SnimiStaEnd(ByVal OldID As Integer, ByVal newID As Integer, ByVal sMessage As String)
+        ZavrsiSnimanjeReda(GVSta, colRMS_ID, OldID, newID, sMessage)
+    End Sub
+
+    ''' <summary>
+    ''' Deletes the focused order after confirmation (number and date shown), through
+    ''' classRMZag.Delete as the customer orders do, and takes it off the grid.
+    ''' </summary>
+    Private Sub BrisiZaglavlje()
+        If myPRIKAZ = 1 OrElse GVZag.FocusedRowHandle < 0 Then Exit Sub
+        If trenutnoPravo < 2 Then
+            WarningMessage(LR(2181, -1))
+            Exit Sub
+        End If
+        ShowYesNo(LR(2362, -1), GVZag.GetFocusedRowCellValue(colRMZ_DOK) & " - " & GVZag.GetFocusedRowCellValue(colRMZ_DATDOK), LR(21, -1), False)
+        If gYesNo = 0 Then Exit Sub
+
+        classRMZag.Delete(CStr(GVZag.GetFocusedRowCellValue(colRMZ_ID)), NullToPrazno(GVZag.GetFocusedRowCellValue(colRMZ_DDC)) <> String.Empty, CShort(_vrstaDokumenta))
+        GVZag.DeleteRow(GVZag.FocusedRowHandle)
+        If GVZag.RowCount = 0 Then GCSta.DataSource = Nothing
+        ButtonsEnabled()
+    End Sub
+
+    ''' <summary>
+    ''' Deletes the focused line of the order after confirmation (item code and name shown),
+    ''' through classRMSta.Delete as the customer orders do, and takes it off the grid.
+    ''' </summary>
+    Private Sub BrisiStavku()
+        If myPRIKAZ = 1 OrElse GVZag.FocusedRowHandle < 0 OrElse GVSta.FocusedRowHandle < 0 Then Exit Sub
+        If trenutnoPravo < 2 Then
+            WarningMessage(LR(2181, -1))
+            Exit Sub
+        End If
+        ShowYesNo(LR(2362, -1), GVSta.GetFocusedRowCellValue(colRMS_SIFRA) & " - " & GVSta.GetFocusedRowCellValue(colART_NAZIV), LR(21, -1), False)
+        If gYesNo = 0 Then Exit Sub
+
+        classRMSta.Delete(CStr(GVSta.GetFocusedRowCellValue(colRMS_ID)), 0)
+        GVSta.DeleteRow(GVSta.FocusedRowHandle)
+        ButtonsEnabled()
+    End Sub
+
 End Class

@@ -19,4 +19,13 @@ Partial Public Class NarudzbeDobavZbirna
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The layout options every screen's option box starts with, with this form's icons: LR(61)
+    ''' save the layout (floppy), LR(62) back to the default (restore).
+    ''' </summary>
+    Private Sub PopulateComboOpcije()
+        comboOpcije.Properties.Items.Add(New DevExpress.XtraEditors.Controls.ImageComboBoxItem(LR(61, -1), 0, 3))
+        comboOpcije.Properties.Items.Add(New DevExpress.XtraEditors.Controls.ImageComboBoxItem(LR(62, -1), 1, 4))
+    End Sub
+
 End Class

@@ -165,4 +165,63 @@ Partial Public Class RMNarudzbeKupacaForm
         Next
     End Sub
 
+    ''' <summary>
+    ''' The payment methods as "ID.Name" items; SnimiZaglavlje and LoadZaglavlje read the number
+    ''' before the dot as RMZ_POS_STOL.
+    ''' </summary>
+    Private Sub PopulateCboNacinPlacanja()
+        Dim dt As DataTable = classNaciniPlacanja.PopulateRepositoryLookUpNacinPlacanja()
+        If dt Is Nothing Then Exit Sub
+        For Each dr As DataRow In dt.Rows
+            cboNacinPlacanja.Properties.Items.Add(CStr(dr("VM")) & "." & CStr(dr("DM")))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The focused order in the order report RMNarudzbe; Slovo is its barcode mode ("3" adds each
+    ''' item's first barcode). isDirect prints at once, otherwise a preview opens.
+    ''' </summary>
+    Private Sub Printaj(ByVal isDirect As Boolean, ByVal Slovo As String)
+        If GVZag.FocusedRowHandle < 0 OrElse GVSta.RowCount = 0 Then Exit Sub
+        Dim rpt As New RMNarudzbe("", LR(78), CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID)), ParBarKod:=Slovo)
+        Dim tool As New DevExpress.XtraReports.UI.ReportPrintTool(rpt, False)
+        If isDirect Then
+            tool.Print()
+        Else
+            tool.ShowRibbonPreview()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The warehouse order (RMNalogSkladistu, from the order) of the focused order, previewed;
+    ''' Vrsta 2 adds the lines' additional description (the second button's caption, LR(634)).
+    ''' </summary>
+    Private Sub PrintajPrateceDokumente(ByVal Vrsta As Short)
+        If GVZag.FocusedRowHandle < 0 Then Exit Sub
+        Dim dodatni As String = If(Vrsta = 2, "1", "0")
+        Dim rpt As New RMNalogSkladistu(LR(2030), CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID)), dodatni, "0", "0", "0", "dbo.tblRMSta.RMS_ID ASC", False, True, _Konto)
+        Dim tool As New DevExpress.XtraReports.UI.ReportPrintTool(rpt, False)
+        tool.ShowRibbonPreview()
+    End Sub
+
+    ''' <summary>
+    ''' Progress of NarudzbeKupacaImportExcel, on the UI thread: INIT shows the bar sized to the
+    ''' rows, PROGRES moves it, END and ENDSAGRESKOM hide it and reload the lines; the missing codes
+    ''' or the error come in dodatnaPoruka.
+    ''' </summary>
+    Friend Sub ExcelProgesCallback(ByVal trenutno As Integer, ByVal Ukupno As Integer, ByVal msg As String, ByVal dodatnaPoruka As String)
+        Select Case msg
+            Case "INIT"
+                ProgreSS.Properties.Maximum = Ukupno
+                ProgreSS.EditValue = 0
+                ProgreSS.Visible = True
+            Case "PROGRES"
+                ProgreSS.EditValue = trenutno
+            Case Else
+                ProgreSS.Visible = False
+                If msg = "ENDSAGRESKOM" Then MyNotePad(dodatnaPoruka)
+                PopulateGridStavke(CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID)))
+        End Select
+    End Sub
+
 End Class

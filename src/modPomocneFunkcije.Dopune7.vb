@@ -1,0 +1,78 @@
+' Module-level helpers that the screens' save callbacks share.
+
+Partial Module modPomocneFunkcije
+
+    ''' <summary>
+    ''' The end of a background save of a grid row (SnimiZagEnd/SnimiStaEnd of classRMSnimiZagAsync
+    ''' and classRMSnimiStaAsync): with a message the row added under the temporary OldID is
+    ''' removed and the message shown (a number is an LR text); otherwise the row takes the saved
+    ''' newID. True when the save succeeded.
+    ''' </summary>
+    Friend Function ZavrsiSnimanjeReda(ByVal view As DevExpress.XtraGrid.Views.Base.ColumnView, ByVal colID As DevExpress.XtraGrid.Columns.GridColumn,
+                                       ByVal OldID As Integer, ByVal newID As Integer, ByVal sMessage As String) As Boolean
+        Dim rowHandle As Integer = view.LocateByValue(0, colID, OldID)
+        Dim imaRed As Boolean = rowHandle <> Integer.MinValue AndAlso rowHandle >= 0
+        If Not String.IsNullOrWhiteSpace(sMessage) Then
+            If imaRed Then view.DeleteRow(rowHandle)
+            If IsNumeric(sMessage) Then
+                ErrorMessage(LR(CInt(sMessage)))
+            Else
+                ErrorMessage("CallBack: " & sMessage)
+            End If
+            Return False
+        End If
+        If imaRed Then view.SetRowCellValue(rowHandle, colID, newID)
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Fills a year box: the journal entries given as value/caption pairs (the first one chosen),
+    ''' and, online, the years that hold documents of kind VD, merged in later from a background
+    ''' thread through callback (classRMZag.PopulateCBOGodina). The caption column is added once
+    ''' (bDodaoKol). Returns the thread, or Nothing offline.
+    ''' </summary>
+    Friend Function PopuniCboGodina(ByVal forma As XtraForm, ByVal cbo As LookUpEdit, ByVal dt As DataTable, ByVal VD As Short,
+                                    ByVal callback As PravilaIzvodaDelegat, ByRef bDodaoKol As Boolean, ByVal ParamArray dnevnici() As String) As Threading.Thread
+        dt.Columns.Clear()
+        dt.Rows.Clear()
+        dt.Columns.Add("DD", GetType(String))
+        dt.Columns.Add("Naziv", GetType(String))
+        For i As Integer = 0 To dnevnici.Length - 2 Step 2
+            dt.Rows.Add(dnevnici(i), dnevnici(i + 1))
+        Next
+
+        Dim nit As Threading.Thread = Nothing
+        If gOnlineOffLine = 1 Then
+            Dim cg As New classRMZag With {.ClientForm = forma, .P09_RMZ_VD = VD, .CallClientCallback = callback}
+            nit = New Threading.Thread(AddressOf cg.PopulateCBOGodina) With {.Name = "Godine", .IsBackground = True}
+            nit.Start()
+        End If
+
+        cbo.Properties.DataSource = dt
+        cbo.Properties.ValueMember = "DD"
+        cbo.Properties.DisplayMember = "Naziv"
+        If Not bDodaoKol Then
+            cbo.Properties.Columns.Add(New DevExpress.XtraEditors.Controls.LookUpColumnInfo("Naziv", "Naziv", 70))
+            bDodaoKol = True
+        End If
+        cbo.EditValue = dnevnici(0)
+        Return nit
+    End Function
+
+    ''' <summary>
+    ''' The buttons of a document screen: in the journal a header can always be added, a header
+    ''' needs to be focused for changing it or adding lines, lines are needed for changing one and
+    ''' for posting; in the archive nothing is added or changed. Printing needs lines.
+    ''' </summary>
+    Friend Sub OmoguciDugmadDokumenta(ByVal dnevnik As Boolean, ByVal imaZag As Boolean, ByVal imaSta As Boolean,
+                                      ByVal noviZag As Control, ByVal izmjeniZag As Control, ByVal novaSta As Control,
+                                      ByVal izmjeniSta As Control, ByVal knjizi As Control, ByVal print As Control)
+        noviZag.Enabled = dnevnik
+        izmjeniZag.Enabled = dnevnik AndAlso imaZag
+        novaSta.Enabled = dnevnik AndAlso imaZag
+        izmjeniSta.Enabled = dnevnik AndAlso imaSta
+        knjizi.Enabled = dnevnik AndAlso imaSta
+        print.Enabled = imaSta
+    End Sub
+
+End Module
