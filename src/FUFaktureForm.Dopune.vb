@@ -41,25 +41,15 @@ Partial Public Class FUFaktureForm
             godina = CShort(cboGodina.EditValue)
         End If
         dtZag = classRMZag.PopulateGridZagFakt(CStr(mySklad), CShort(myVrstaDokumenta), tip, godina, 0)
-        GCZag.DataSource = dtZag
-        GVZag.ClearSelection()
-        If dtZag.Rows.Count > 0 Then
-            GVZag.FocusedRowHandle = 0
-            GVZag.SelectRow(0)
-        End If
+        VeziIFokusirajPrvi(GCZag, GVZag, dtZag)
         SetHourGlass(False)
     End Sub
 
     ''' <summary>The lines of one invoice (classRMSta.PopulateGridStaFakt) in both line grids, the first focused.</summary>
     Private Sub PopulateGridStavke(ByVal ZagID As Integer)
         dtSta = classRMSta.PopulateGridStaFakt(ZagID)
-        GCSta.DataSource = dtSta
         GCSta2.DataSource = dtSta
-        GVSta.ClearSelection()
-        If dtSta.Rows.Count > 0 Then
-            GVSta.FocusedRowHandle = 0
-            GVSta.SelectRow(0)
-        End If
+        VeziIFokusirajPrvi(GCSta, GVSta, dtSta)
     End Sub
 
     Private Sub ButtonsEnabled()

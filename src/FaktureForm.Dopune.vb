@@ -85,12 +85,7 @@ Partial Public Class FaktureForm
 
         dtZag = classRMZag.PopulateGridZagFakt(_Konto, CShort(vrstaDokumenta), TipGodine, GOD1, GOD)
 
-        GCZag.DataSource = dtZag
-        GVZag.ClearSelection()
-        If dtZag.Rows.Count > 0 Then
-            GVZag.FocusedRowHandle = 0
-            GVZag.SelectRow(0)
-        End If
+        VeziIFokusirajPrvi(GCZag, GVZag, dtZag)
 
         Call ButtonsEnabled("PopulateGridZaglavlja")
         SetHourGlass(False)
@@ -119,12 +114,7 @@ Partial Public Class FaktureForm
         If Not String.IsNullOrEmpty(msg) Then WarningMessage(msg)
         If myDT IsNot Nothing Then
             dtZag = myDT
-            GCZag.DataSource = dtZag
-            GVZag.ClearSelection()
-            If dtZag.Rows.Count > 0 Then
-                GVZag.FocusedRowHandle = 0
-                GVZag.SelectRow(0)
-            End If
+            VeziIFokusirajPrvi(GCZag, GVZag, dtZag)
         End If
         Call ButtonsEnabled("PopulateGridZagPrekoKlaseCallBack")
         SetHourGlass(False)

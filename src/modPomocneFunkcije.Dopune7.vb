@@ -31,7 +31,7 @@ Partial Module modPomocneFunkcije
     ''' thread through callback (classRMZag.PopulateCBOGodina). The caption column is added once
     ''' (bDodaoKol). Returns the thread, or Nothing offline.
     ''' </summary>
-    Friend Function PopuniCboGodina(ByVal forma As XtraForm, ByVal cbo As LookUpEdit, ByVal dt As DataTable, ByVal VD As Short,
+    Friend Function PopuniCboGodina(ByVal forma As DevExpress.XtraEditors.XtraForm, ByVal cbo As DevExpress.XtraEditors.LookUpEdit, ByVal dt As DataTable, ByVal VD As Short,
                                     ByVal callback As PravilaIzvodaDelegat, ByRef bDodaoKol As Boolean, ByVal ParamArray dnevnici() As String) As Threading.Thread
         dt.Columns.Clear()
         dt.Rows.Clear()
@@ -73,6 +73,16 @@ Partial Module modPomocneFunkcije
         izmjeniSta.Enabled = dnevnik AndAlso imaSta
         knjizi.Enabled = dnevnik AndAlso imaSta
         print.Enabled = imaSta
+    End Sub
+
+    ''' <summary>Binds a table to a grid and focuses and selects its first row, if it has one.</summary>
+    Friend Sub VeziIFokusirajPrvi(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal view As DevExpress.XtraGrid.Views.Grid.GridView, ByVal dt As DataTable)
+        grid.DataSource = dt
+        view.ClearSelection()
+        If dt IsNot Nothing AndAlso dt.Rows.Count > 0 Then
+            view.FocusedRowHandle = 0
+            view.SelectRow(0)
+        End If
     End Sub
 
 End Module
