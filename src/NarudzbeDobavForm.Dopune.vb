@@ -94,10 +94,7 @@ Partial Public Class NarudzbeDobavForm
         Dim snimi As New classRMSnimiZagAsync(Me, isNew, clZag, Me.Name.ToLower, "", "")
         snimi.iTip = 0
         snimi.oldID = zagid
-        SnimiZagThread = New Threading.Thread(AddressOf snimi.SnimiZag)
-        SnimiZagThread.Name = "SnimiRMZag"
-        SnimiZagThread.IsBackground = True
-        SnimiZagThread.Start()
+        SnimiZagThread = PokreniUPozadini(AddressOf snimi.SnimiZag, "SnimiRMZag")
 
         If isNew Then
             isLoading = True
@@ -159,10 +156,7 @@ Partial Public Class NarudzbeDobavForm
         Dim snimi As New classRMSnimiStaAsync(Me, isNew, String.Empty, clSta, Me.Name)
         snimi.iTip = 0
         snimi.oldID = staid
-        SnimiStaThread = New Threading.Thread(AddressOf snimi.SnimiSta)
-        SnimiStaThread.Name = "SnimiRMSta"
-        SnimiStaThread.IsBackground = True
-        SnimiStaThread.Start()
+        SnimiStaThread = PokreniUPozadini(AddressOf snimi.SnimiSta, "SnimiRMSta")
         Return True
     End Function
 

@@ -224,4 +224,17 @@ Partial Public Class RMNarudzbeKupacaForm
         End Select
     End Sub
 
+    ''' <summary>
+    ''' Quick line entry (bckBrziUnos): as NarudzbeDobavForm's receipt-style entry does, Tab then
+    ''' skips the quantity, the prices and the additional description, so lines go in code after
+    ''' code; off, they are visited again. The check item follows the state.
+    ''' </summary>
+    Private Sub PodesiBrziUnosStavki()
+        bckBrziUnos.Checked = brziUnosStavki
+        ceKolicina.TabStop = Not brziUnosStavki
+        ceVPC.TabStop = Not brziUnosStavki
+        ceMPC.TabStop = Not brziUnosStavki
+        txtDodatniOpis.TabStop = Not brziUnosStavki
+    End Sub
+
 End Class

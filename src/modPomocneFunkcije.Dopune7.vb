@@ -44,8 +44,7 @@ Partial Module modPomocneFunkcije
         Dim nit As Threading.Thread = Nothing
         If gOnlineOffLine = 1 Then
             Dim cg As New classRMZag With {.ClientForm = forma, .P09_RMZ_VD = VD, .CallClientCallback = callback}
-            nit = New Threading.Thread(AddressOf cg.PopulateCBOGodina) With {.Name = "Godine", .IsBackground = True}
-            nit.Start()
+            nit = PokreniUPozadini(AddressOf cg.PopulateCBOGodina, "Godine")
         End If
 
         cbo.Properties.DataSource = dt
@@ -84,5 +83,12 @@ Partial Module modPomocneFunkcije
             view.SelectRow(0)
         End If
     End Sub
+
+    ''' <summary>Starts posao on a named background thread (one that does not keep the program alive) and returns it.</summary>
+    Friend Function PokreniUPozadini(ByVal posao As Threading.ThreadStart, ByVal ime As String) As Threading.Thread
+        Dim nit As New Threading.Thread(posao) With {.Name = ime, .IsBackground = True}
+        nit.Start()
+        Return nit
+    End Function
 
 End Module
