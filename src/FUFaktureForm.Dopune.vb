@@ -29,18 +29,14 @@ Partial Public Class FUFaktureForm
 
     ''' <summary>
     ''' The invoice headers of the warehouse at once (classRMZag.PopulateGridZagFakt): both journal
-    ''' entries load the journal (kind 0), a year its archive (kind 2), as FaktureForm's year box
-    ''' does; the first header is focused.
+    ''' entries load the journal (kind 0), another entry is read as FaktureForm's year box reads
+    ''' it; the first header is focused.
     ''' </summary>
     Private Sub PopulateGridZaglavlja()
         SetHourGlass(True)
-        Dim tip As Short = 0
-        Dim godina As Short = 0
-        If myPRIKAZ <> 0 AndAlso IsNumeric(cboGodina.EditValue) Then
-            tip = 2
-            godina = CShort(cboGodina.EditValue)
-        End If
-        dtZag = classRMZag.PopulateGridZagFakt(CStr(mySklad), CShort(myVrstaDokumenta), tip, godina, 0)
+        Dim tip, GOD, GOD1 As Int16
+        If myPRIKAZ <> 0 Then GodineIzVrijednosti(cboGodina.EditValue, tip, GOD, GOD1)
+        dtZag = classRMZag.PopulateGridZagFakt(CStr(mySklad), CShort(myVrstaDokumenta), tip, GOD1, GOD)
         VeziIFokusirajPrvi(GCZag, GVZag, dtZag)
         SetHourGlass(False)
     End Sub

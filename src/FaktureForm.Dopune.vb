@@ -61,20 +61,7 @@ Partial Public Class FaktureForm
     ''' GOD = X and GOD1 = Y; a plain year N kind 2 with GOD1 = N.
     ''' </summary>
     Private Sub GodineIzBoxa(ByRef TipGodine As Int16, ByRef GOD As Int16, ByRef GOD1 As Int16)
-        If cboGodina.EditValue = "Dnevnik" Then
-            TipGodine = 0
-            GOD = 0
-            GOD1 = 0
-        ElseIf Not IsNumeric(cboGodina.EditValue) Then
-            TipGodine = 1
-            Dim godina() As String = cboGodina.EditValue.ToString.Split("-")
-            GOD = godina(0).ToString
-            GOD1 = godina(1).ToString
-        Else
-            TipGodine = 2
-            GOD = 0
-            GOD1 = cboGodina.EditValue
-        End If
+        GodineIzVrijednosti(cboGodina.EditValue, TipGodine, GOD, GOD1)
     End Sub
 
     ''' <summary>Loads the invoice headers of the chosen period at once and focuses the first.</summary>

@@ -91,4 +91,25 @@ Partial Module modPomocneFunkcije
         Return nit
     End Function
 
+    ''' <summary>
+    ''' A year box value as the header queries take it: "Dnevnik" gives kind 0; "X-Y" kind 1 with
+    ''' GOD = X and GOD1 = Y; a plain year N kind 2 with GOD1 = N.
+    ''' </summary>
+    Friend Sub GodineIzVrijednosti(ByVal vrijednost As Object, ByRef TipGodine As Int16, ByRef GOD As Int16, ByRef GOD1 As Int16)
+        If vrijednost = "Dnevnik" Then
+            TipGodine = 0
+            GOD = 0
+            GOD1 = 0
+        ElseIf Not IsNumeric(vrijednost) Then
+            TipGodine = 1
+            Dim godina() As String = vrijednost.ToString.Split("-")
+            GOD = godina(0).ToString
+            GOD1 = godina(1).ToString
+        Else
+            TipGodine = 2
+            GOD = 0
+            GOD1 = vrijednost
+        End If
+    End Sub
+
 End Module
