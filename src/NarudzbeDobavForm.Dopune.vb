@@ -171,12 +171,7 @@ Partial Public Class NarudzbeDobavForm
     ''' </summary>
     Private Sub BrisiZaglavlje()
         If myPRIKAZ = 1 OrElse GVZag.FocusedRowHandle < 0 Then Exit Sub
-        If trenutnoPravo < 2 Then
-            WarningMessage(LR(2181, -1))
-            Exit Sub
-        End If
-        ShowYesNo(LR(2362, -1), GVZag.GetFocusedRowCellValue(colRMZ_DOK) & " - " & GVZag.GetFocusedRowCellValue(colRMZ_DATDOK), LR(21, -1), False)
-        If gYesNo = 0 Then Exit Sub
+        If Not PotvrdiBrisanje(GVZag.GetFocusedRowCellValue(colRMZ_DOK) & " - " & GVZag.GetFocusedRowCellValue(colRMZ_DATDOK)) Then Exit Sub
 
         classRMZag.Delete(CStr(GVZag.GetFocusedRowCellValue(colRMZ_ID)), NullToPrazno(GVZag.GetFocusedRowCellValue(colRMZ_DDC)) <> String.Empty, CShort(_vrstaDokumenta))
         GVZag.DeleteRow(GVZag.FocusedRowHandle)
@@ -190,16 +185,21 @@ Partial Public Class NarudzbeDobavForm
     ''' </summary>
     Private Sub BrisiStavku()
         If myPRIKAZ = 1 OrElse GVZag.FocusedRowHandle < 0 OrElse GVSta.FocusedRowHandle < 0 Then Exit Sub
-        If trenutnoPravo < 2 Then
-            WarningMessage(LR(2181, -1))
-            Exit Sub
-        End If
-        ShowYesNo(LR(2362, -1), GVSta.GetFocusedRowCellValue(colRMS_SIFRA) & " - " & GVSta.GetFocusedRowCellValue(colART_NAZIV), LR(21, -1), False)
-        If gYesNo = 0 Then Exit Sub
+        If Not PotvrdiBrisanje(GVSta.GetFocusedRowCellValue(colRMS_SIFRA) & " - " & GVSta.GetFocusedRowCellValue(colART_NAZIV)) Then Exit Sub
 
         classRMSta.Delete(CStr(GVSta.GetFocusedRowCellValue(colRMS_ID)), 0)
         GVSta.DeleteRow(GVSta.FocusedRowHandle)
         ButtonsEnabled()
     End Sub
+
+    ''' <summary>The right to delete (at least 2) and the user's yes to deleting what opis names.</summary>
+    Private Function PotvrdiBrisanje(ByVal opis As String) As Boolean
+        If trenutnoPravo < 2 Then
+            WarningMessage(LR(2181, -1))
+            Return False
+        End If
+        ShowYesNo(LR(2362, -1), opis, LR(21, -1), False)
+        Return gYesNo <> 0
+    End Function
 
 End Class
