@@ -194,19 +194,12 @@ Partial Public Class GKDnevniForm
         End If
         If GView.RowCount = 0 OrElse Not btnKnjizi.Enabled OrElse GViewTree.FocusedRowHandle < 0 Then Exit Sub
 
-        Dim dt As New DataTable("Proknjizeno")
-        dt.Columns.Add("FIELD1", GetType(String))
-        dt.Columns.Add("FIELD2", GetType(String))
-        dt.Columns.Add("FIELD3", GetType(String))
-        dt.Rows.Add(GViewTree.GetFocusedRowCellValue(collGKM_VN), GViewTree.GetFocusedRowCellValue(collGKM_NALOG), GViewTree.GetFocusedRowCellValue(collGKM_DATNALOG))
-        Dim ds As New DataSet
-        ds.Tables.Add(dt)
-
-        If Not Pozovi(Prijavi(New CloudGK.CloudGKClient, "CloudGK"), Function(ws)
-                                                                         Dim poruka As String = String.Empty
-                                                                         ws.Knjizi(gFirmaGUID, ds, True, False, poruka)
-                                                                         Return poruka
-                                                                     End Function, "GKDnevniForm-Knjizi") Then Exit Sub
+        Dim poruka As String = String.Empty
+        classGKDnevni.Knjizi_Single(CStr(GViewTree.GetFocusedRowCellValue(collGKM_VN)), CStr(GViewTree.GetFocusedRowCellValue(collGKM_NALOG)), CDate(GViewTree.GetFocusedRowCellValue(collGKM_DATNALOG)), True, poruka)
+        If poruka <> "" Then
+            ErrorMessage(poruka)
+            Exit Sub
+        End If
         PopulateTLV()
         PopulateGrid()
         Dim d As New ToDoDelegat(AddressOf OsvjeziToDo)

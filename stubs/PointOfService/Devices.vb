@@ -53,6 +53,25 @@ Namespace Microsoft.PointOfService
         End Function
 
         ''' <summary>
+        ''' The registered device of the given kind and logical name (case is ignored), or Nothing.
+        ''' </summary>
+        Public Function GetDevice(type As DeviceType, logicalName As String) As DeviceInfo
+            Dim devices = GetDevices(type, DeviceCompatibilities.Opos)
+            For i As Integer = 0 To devices.Count - 1
+                If String.Equals(devices(i).LogicalNames(0), logicalName, StringComparison.OrdinalIgnoreCase) Then Return devices(i)
+            Next
+            Return Nothing
+        End Function
+
+        ''' <summary>
+        ''' The device object for a registered device; printers are the only kind listed.
+        ''' </summary>
+        Public Function CreateInstance(device As DeviceInfo) As PosCommon
+            If device Is Nothing Then Throw New ArgumentNullException(NameOf(device))
+            Return New PosPrinter(device.LogicalNames(0))
+        End Function
+
+        ''' <summary>
         ''' The name of the OPOS device class under which a kind of device is registered.
         ''' </summary>
         Private Shared Function OposClass(type As DeviceType) As String

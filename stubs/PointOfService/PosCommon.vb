@@ -30,6 +30,13 @@ Namespace Microsoft.PointOfService
         ''' <summary>
         ''' Gives the claim up; the device is disabled with it.
         ''' </summary>
+        Public Sub Open()
+        End Sub
+
+        Public Sub Close()
+            Release()
+        End Sub
+
         Public Sub Release()
             _deviceEnabled = False
             _claimed = False
@@ -37,11 +44,32 @@ Namespace Microsoft.PointOfService
     End Class
 
     ''' <summary>
-    ''' A receipt printer. The program only holds printers (POSForm, TouchPOSForm) and sends them
-    ''' nothing, so the stand-in has no print member.
+    ''' The stations of a receipt printer that the program prints on.
+    ''' </summary>
+    Public Enum PrinterStation
+        Receipt
+    End Enum
+
+    ''' <summary>
+    ''' A receipt printer. What it is sent to print is appended to the text file
+    ''' PosPrinter_<logical name>.txt in the temporary folder, which stands for the paper.
     ''' </summary>
     Public Class PosPrinter
         Inherits PosCommon
+
+        Private ReadOnly _logicalName As String
+
+        Friend Sub New(logicalName As String)
+            _logicalName = logicalName
+        End Sub
+
+        ''' <summary>
+        ''' Prints the text on the station; the printer must be open, claimed and enabled.
+        ''' </summary>
+        Public Sub PrintNormal(station As PrinterStation, data As String)
+            If Not DeviceEnabled Then Throw New InvalidOperationException("The printer is not enabled.")
+            IO.File.AppendAllText(IO.Path.Combine(IO.Path.GetTempPath(), "PosPrinter_" & _logicalName & ".txt"), data)
+        End Sub
     End Class
 
     ''' <summary>
