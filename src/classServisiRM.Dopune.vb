@@ -1,0 +1,323 @@
+''' <summary>
+''' More service jobs of the goods documents: marks and customs numbers written onto existing
+''' documents, invoices from calculations and from XML, calculation lines from orders and from a
+''' GS transport file, work orders (by sales, sister sub-orders, splits, names, statuses, origin)
+''' and transfers from work orders. Each member calls its CloudRM5 or CloudRMServisi operation
+''' and hands back what the operation answers.
+''' </summary>
+Partial Public Class classServisiRM
+
+#Region " Oznake i TKM "
+
+    ''' <summary>Writes the mark (RMZ_POS_SIFRAOSIGURANJA) onto an existing document.</summary>
+    Friend Shared Sub Oznaka_UpisNaPostojeciDokument(ByVal ZagID As Integer, ByVal Oznaka As String)
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            client.RobniDokumenti_UbacivanjeOznaka(gFirmaGUID, ZagID, Oznaka)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-Oznaka_UpisNaPostojeciDokument", ex.ToString)
+        End Try
+    End Sub
+
+    ''' <summary>The same for a transfer, whose receiving document is OtacID.</summary>
+    Friend Shared Sub Oznaka_UpisNaPostojeciDokumentPrijenosnice(ByVal ZagID As Integer, ByVal Oznaka As String, ByVal OtacID As Integer)
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            client.RobniDokumenti_UbacivanjeOznakaPrijenosnice(gFirmaGUID, ZagID, Oznaka, OtacID)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-Oznaka_UpisNaPostojeciDokumentPrijenosnice", ex.ToString)
+        End Try
+    End Sub
+
+    ''' <summary>Writes the TKM/TKV number (RMZ_TKM) onto an existing document.</summary>
+    Friend Shared Sub TKM_UpisNaPostojeciDokument(ByVal ZagID As Integer, ByVal TKM As String)
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            client.RobniDokumenti_UbacivanjeTKM(gFirmaGUID, ZagID, TKM)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-TKM_UpisNaPostojeciDokument", ex.ToString)
+        End Try
+    End Sub
+
+#End Region
+
+#Region " Fakture i kalkulacije "
+
+    ''' <summary>Invoices read from an XML file (the data set) made by the service; its answer, empty when done.</summary>
+    Friend Shared Function Fakture_ImportXML(ByVal DS As DataSet) As String
+        Dim client As CloudRMServisi4.CloudRMServisi4Client = Servisi4()
+        Try
+            Fakture_ImportXML = client.Fakture_ImportServis(gFirmaGUID, DS)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' The invoice ZagID of the customer gets the lines of a calculation (Stavke); Poruka gets the
+    ''' service's notes, "GREŠKA: ..." when it failed.
+    ''' </summary>
+    Friend Shared Sub Fakture_IzKalkulacija(ByVal Stavke As DataTable, ByVal Kupac As String, ByVal ZagID As Integer, ByVal Datum As Date,
+                                            ByVal VS As VrsteSkladista, ByVal Skladiste As Integer, ByRef Poruka As String)
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            Dim odgovor As Integer = 0
+            Poruka = NullToPrazno(client.Faktura_iz_Kalkulacije(gFirmaGUID, ZagID, Kupac, Datum, CShort(Skladiste), CShort(VS), Stavke, odgovor))
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Poruka = "GREŠKA: " & ex.Message
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Lines of the calculation UZagID from the orders in NizNarudzbi (their ids, comma separated),
+    ''' per line or summed; the answer, empty when done.
+    ''' </summary>
+    Friend Shared Function Kalkulacije_StavkeIzNarudzbi(ByVal NizNarudzbi As String, ByVal UZagID As Integer, ByVal Skladiste As Short, ByVal VS As VrsteSkladista,
+                                                        ByVal PoStavkama As Boolean, ByVal JednaNarudzba As Integer) As String
+        Dim client As CloudRMServisi3.CloudRMServisi3Client = Servisi3()
+        Try
+            Kalkulacije_StavkeIzNarudzbi = client.Kalkulacija_ServisIzNarudzbe(gFirmaGUID, NizNarudzbi, UZagID, Skladiste, CByte(VS), PoStavkama, JednaNarudzba)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>The lines of a GS transport file (read into the data set) onto the calculation ZagID; the answer.</summary>
+    Friend Shared Function Kalkulacije_ImportGS(ByVal DS As DataSet, ByVal ZagID As Integer, ByVal Skladiste As Short, ByVal VS As Byte) As String
+        Dim client As CloudRMServisi2.CloudRMServisi2Client = Servisi2()
+        Try
+            Kalkulacije_ImportGS = client.Kalkulacije_ImportDS_GS(gFirmaGUID, ZagID, DS, Skladiste, VS, gNC, gZ)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+#End Region
+
+#Region " Inventure "
+
+    ''' <summary>
+    ''' Joins the lines of the same code of an inventory and brings the book stock of the day onto
+    ''' them: the service's job of that name, which reads the lines itself, so the copy of the
+    ''' lines the form passes is not sent. The answer, empty when done.
+    ''' </summary>
+    Friend Shared Function Inventure_SpajanjeSifriAzuriranjeStanja_LocalProcessing(ByVal ZagID As Integer, ByVal NaDan As Date, ByVal Skladiste As Short, ByVal VS As Short,
+                                                                                   ByVal Stavke As DataTable) As String
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            Inventure_SpajanjeSifriAzuriranjeStanja_LocalProcessing = client.Inventure_SpajanjeSifriAzuriranjeStanja(gFirmaGUID, ZagID, Skladiste, VS, NaDan)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+#End Region
+
+#Region " Radni nalozi "
+
+    ''' <summary>
+    ''' The lines of the work order ZagID for the split dialog (quantities to split, or material
+    ''' shares); the service's table. The dialog passes the order's parent and its mode too; the
+    ''' operation takes only the order.
+    ''' </summary>
+    Friend Shared Function RadniNalog_GridCjepanje(ByVal OtacID As Integer, ByVal ZagID As Integer, ByVal Posiljalac As Short) As DataTable
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            Dim sOdgovor As String = String.Empty
+            RadniNalog_GridCjepanje = client.RadniNalog_GridCijepanjeNaloga(gFirmaGUID, ZagID, sOdgovor)
+            client.Close()
+            Poruka(sOdgovor)
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-RadniNalog_GridCjepanje", ex.ToString)
+            Return New DataTable
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' The invoices (VD 2, or 3 with the pro-formas) of the warehouse on the day from which work
+    ''' orders can be made; the service's table, empty when it sends none.
+    ''' </summary>
+    Friend Shared Function RadniNalozi_ServisiPopulateGrid(ByVal Skladiste As Integer, ByVal NaDan As Date, ByVal VD As Short) As DataTable
+        Dim client As CloudRMServisi3.CloudRMServisi3Client = Servisi3()
+        Try
+            Dim sMessage As String = String.Empty
+            Dim isZip As Boolean = False
+            Dim bajtovi As Byte() = client.RadniNalozi_ServisPoProdajiGrid(gFirmaGUID, VD, Skladiste, NaDan, sMessage, isZip)
+            client.Close()
+            Poruka(sMessage)
+            Return TablicaIzBajtova(bajtovi, isZip)
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-RadniNalozi_ServisiPopulateGrid", ex.ToString)
+            Return New DataTable
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Work orders made from the sales in NizZag (invoice ids, comma separated) of the day: the
+    ''' material from MaterijalnoSkladiste, the products into SkladisteProizvoda; Nacin 0, 1 or 2 is
+    ''' one order in all, per customer or per invoice. The answer; "ERROR: ..." when the call fails.
+    ''' </summary>
+    Friend Shared Function RadniNalozi_KreirajPoProdaji(ByVal NizZag As String, ByVal MaterijalnoSkladiste As Short, ByVal SkladisteProizvoda As Short, ByVal NaDan As Date,
+                                                        ByVal VD As Byte, ByVal Nacin As Byte) As String
+        Dim client As CloudRMServisi3.CloudRMServisi3Client = Servisi3()
+        Try
+            RadniNalozi_KreirajPoProdaji = client.RadniNalozi_NaOsnovuProdaje(gFirmaGUID, NizZag, NaDan, MaterijalnoSkladiste, SkladisteProizvoda, VD, Nacin)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return "ERROR: " & ex.Message
+        End Try
+    End Function
+
+    ''' <summary>The sister sub-orders of the work order ZagID; the answer, empty when done.</summary>
+    Friend Shared Function RadniNalozi_KreirajPodNalogeSestrinske(ByVal ZagID As Integer, ByVal Skladiste As Integer, ByVal Partner As String, ByVal UgovorID As Integer,
+                                                                  ByVal PrateciDok As String, ByVal Vezni As String, ByVal KrajnjiDatumOsnovnog As Date) As String
+        Dim client As CloudRMServisi3.CloudRMServisi3Client = Servisi3()
+        Try
+            RadniNalozi_KreirajPodNalogeSestrinske = client.RadniNalozi_KreiranjePodNaloga(gFirmaGUID, Skladiste, ZagID, Partner, PrateciDok, UgovorID, Vezni, KrajnjiDatumOsnovnog)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Work orders from a GS file (its bytes): material from Skladiste1, products into Skladiste2
+    ''' of kind VS2, for the customer on the day, under the tender (0 for none); the answer.
+    ''' </summary>
+    Friend Shared Function RadniNalozi_ImportGS(ByVal Podaci As Byte(), ByVal Skladiste1 As Short, ByVal Skladiste2 As Short, ByVal VS2 As Byte, ByVal Kupac As String,
+                                                ByVal Datum As Date, ByVal ObrJed As String, ByVal Tender As Object) As String
+        Dim client As CloudRMServisi2.CloudRMServisi2Client = Servisi2()
+        Try
+            RadniNalozi_ImportGS = client.RadniNalog_ImportByte_GS(gFirmaGUID, Podaci, Skladiste1, Skladiste2, VS2, Kupac, Datum, ObrJed, CInt(NullToNula(Tender)))
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>Adds the names (UCD) to the lines of the work order; the service's report.</summary>
+    Friend Shared Function RadniNalozi_DodavanjeUCDova(ByVal ZagID As Integer, ByVal OtacID As Integer) As String
+        Dim client As CloudRM5.CloudRM5Client = RM5()
+        Try
+            RadniNalozi_DodavanjeUCDova = client.RadniNalozi_DodavanjeNaimenovanja(gFirmaGUID, ZagID, OtacID)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>Writes off the names (UCD) of the work order; the service's report.</summary>
+    Friend Shared Function RadniNalozi_RazduzivanjeUCDova(ByVal ZagID As Integer, ByVal OtacID As Integer) As String
+        Dim client As CloudRM5.CloudRM5Client = RM5()
+        Try
+            RadniNalozi_RazduzivanjeUCDova = client.RadniNalozi_RazduzivanjeNaimenovanja(gFirmaGUID, ZagID, OtacID)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>The statuses (RMZ_ID, STATUS) of the work orders in NizID (ids, comma separated).</summary>
+    Friend Shared Function RadniNalozi_ProvjeriStatuse(ByVal NizID As String) As DataTable
+        Dim client As CloudRM5.CloudRM5Client = RM5()
+        Try
+            Dim sMessage As String = String.Empty
+            RadniNalozi_ProvjeriStatuse = client.RadniNalozi_ProvjeraStatusa(gFirmaGUID, NizID, sMessage)
+            client.Close()
+            Poruka(sMessage)
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-RadniNalozi_ProvjeriStatuse", ex.ToString)
+            Return Nothing
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' The origin check of the material built into the work orders in NizID: per order (RMZ_ID)
+    ''' its share (POSTO) of material of non-EU origin.
+    ''' </summary>
+    Friend Shared Function RadniNalozi_ProvjeraPorijekla_8_Posto(ByVal NizID As String) As DataTable
+        Dim client As CloudRM5.CloudRM5Client = RM5()
+        Try
+            Dim sMessage As String = String.Empty
+            RadniNalozi_ProvjeraPorijekla_8_Posto = client.RadniNalozi_ProvjeraEUProrijekla(gFirmaGUID, NizID, sMessage)
+            client.Close()
+            Poruka(sMessage)
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-RadniNalozi_ProvjeraPorijekla_8_Posto", ex.ToString)
+            Return Nothing
+        End Try
+    End Function
+
+#End Region
+
+#Region " Prijenosnice iz radnih naloga "
+
+    ''' <summary>
+    ''' The lines of a transfer (ZagID, its receiving document OtacID) from the work orders in
+    ''' NizRadnihNaloga (their ids, comma separated), which go to the service as a table of RMZ_ID;
+    ''' the delivery kind goes as the price method. The service's notes, "GREŠKA: ..." when it failed.
+    ''' </summary>
+    Friend Shared Function PrijenosniceizRadnihNaloga(ByVal ZagID As Integer, ByVal OtacID As Integer, ByVal Sklad1 As Integer, ByVal Sklad2 As Integer,
+                                                      ByVal VS1 As Short, ByVal VS2 As Short, ByVal Datum As Date, ByVal VrstaIsporuke As Short,
+                                                      ByVal NizRadnihNaloga As String) As String
+        Dim nalozi As New DataTable("RadniNalozi")
+        nalozi.Columns.Add("RMZ_ID", GetType(Integer))
+        For Each id As String In NizRadnihNaloga.Split(","c)
+            If id <> "" Then nalozi.Rows.Add(CInt(id))
+        Next
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            Dim odgovor As Integer = 0
+            PrijenosniceizRadnihNaloga = NullToPrazno(client.Prijenosnice_PravljenjeOdRadnihNaloga(gFirmaGUID, ZagID, OtacID, CShort(Sklad1), CShort(Sklad2), VS1, VS2, Datum,
+                                                                                                  gNC, gK, gZ, VrstaIsporuke, gLanguage, nalozi, 0, odgovor))
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            Return "GREŠKA: " & ex.Message
+        End Try
+    End Function
+
+#End Region
+
+#Region " Glavna knjiga "
+
+    ''' <summary>
+    ''' The journal types (VN, VN_NAZIV) for the journal turnover query, from the cache of journal
+    ''' types; Nothing when the cache is empty.
+    ''' </summary>
+    Friend Shared Function PopulateGridVN() As DataTable
+        If classVrsteNaloga.cacheVrsteNaloga Is Nothing OrElse classVrsteNaloga.cacheVrsteNaloga.Rows.Count = 0 Then Return Nothing
+        Using dv As New DataView(classVrsteNaloga.cacheVrsteNaloga)
+            dv.Sort = "VN"
+            Return dv.ToTable(False, "VN", "VN_NAZIV")
+        End Using
+    End Function
+
+#End Region
+
+End Class
