@@ -218,21 +218,23 @@ Partial Public Class classServisiRM
 
     ''' <summary>Adds the names (UCD) to the lines of the work order; the service's report.</summary>
     Friend Shared Function RadniNalozi_DodavanjeUCDova(ByVal ZagID As Integer, ByVal OtacID As Integer) As String
-        Dim client As CloudRM5.CloudRM5Client = RM5()
-        Try
-            RadniNalozi_DodavanjeUCDova = client.RadniNalozi_DodavanjeNaimenovanja(gFirmaGUID, ZagID, OtacID)
-            client.Close()
-        Catch ex As Exception
-            client.Abort()
-            Return ex.Message
-        End Try
+        Return NaimenovanjaNaloga(True, ZagID, OtacID)
     End Function
 
     ''' <summary>Writes off the names (UCD) of the work order; the service's report.</summary>
     Friend Shared Function RadniNalozi_RazduzivanjeUCDova(ByVal ZagID As Integer, ByVal OtacID As Integer) As String
+        Return NaimenovanjaNaloga(False, ZagID, OtacID)
+    End Function
+
+    ''' <summary>The CloudRM5 job that adds (Dodavanje) or writes off the names of a work order.</summary>
+    Private Shared Function NaimenovanjaNaloga(ByVal Dodavanje As Boolean, ByVal ZagID As Integer, ByVal OtacID As Integer) As String
         Dim client As CloudRM5.CloudRM5Client = RM5()
         Try
-            RadniNalozi_RazduzivanjeUCDova = client.RadniNalozi_RazduzivanjeNaimenovanja(gFirmaGUID, ZagID, OtacID)
+            If Dodavanje Then
+                NaimenovanjaNaloga = client.RadniNalozi_DodavanjeNaimenovanja(gFirmaGUID, ZagID, OtacID)
+            Else
+                NaimenovanjaNaloga = client.RadniNalozi_RazduzivanjeNaimenovanja(gFirmaGUID, ZagID, OtacID)
+            End If
             client.Close()
         Catch ex As Exception
             client.Abort()
@@ -242,17 +244,7 @@ Partial Public Class classServisiRM
 
     ''' <summary>The statuses (RMZ_ID, STATUS) of the work orders in NizID (ids, comma separated).</summary>
     Friend Shared Function RadniNalozi_ProvjeriStatuse(ByVal NizID As String) As DataTable
-        Dim client As CloudRM5.CloudRM5Client = RM5()
-        Try
-            Dim sMessage As String = String.Empty
-            RadniNalozi_ProvjeriStatuse = client.RadniNalozi_ProvjeraStatusa(gFirmaGUID, NizID, sMessage)
-            client.Close()
-            Poruka(sMessage)
-        Catch ex As Exception
-            client.Abort()
-            GlobalServiceMessage("classServisiRM-RadniNalozi_ProvjeriStatuse", ex.ToString)
-            Return Nothing
-        End Try
+        Return ProvjeraNaloga(False, NizID)
     End Function
 
     ''' <summary>
@@ -260,15 +252,24 @@ Partial Public Class classServisiRM
     ''' its share (POSTO) of material of non-EU origin.
     ''' </summary>
     Friend Shared Function RadniNalozi_ProvjeraPorijekla_8_Posto(ByVal NizID As String) As DataTable
+        Return ProvjeraNaloga(True, NizID)
+    End Function
+
+    ''' <summary>The CloudRM5 check of the work orders in NizID: their origin (Porijeklo) or their statuses.</summary>
+    Private Shared Function ProvjeraNaloga(ByVal Porijeklo As Boolean, ByVal NizID As String) As DataTable
         Dim client As CloudRM5.CloudRM5Client = RM5()
         Try
             Dim sMessage As String = String.Empty
-            RadniNalozi_ProvjeraPorijekla_8_Posto = client.RadniNalozi_ProvjeraEUProrijekla(gFirmaGUID, NizID, sMessage)
+            If Porijeklo Then
+                ProvjeraNaloga = client.RadniNalozi_ProvjeraEUProrijekla(gFirmaGUID, NizID, sMessage)
+            Else
+                ProvjeraNaloga = client.RadniNalozi_ProvjeraStatusa(gFirmaGUID, NizID, sMessage)
+            End If
             client.Close()
             Poruka(sMessage)
         Catch ex As Exception
             client.Abort()
-            GlobalServiceMessage("classServisiRM-RadniNalozi_ProvjeraPorijekla_8_Posto", ex.ToString)
+            GlobalServiceMessage("classServisiRM-ProvjeraNaloga", ex.ToString)
             Return Nothing
         End Try
     End Function
