@@ -3,7 +3,7 @@
 ''' documents, invoices from calculations and from XML, calculation lines from orders and from a
 ''' GS transport file, work orders (by sales, sister sub-orders, splits, names, statuses, origin)
 ''' and transfers from work orders. Each member calls its CloudRM5 or CloudRMServisi operation
-''' and hands back what the operation answers.
+''' and hands back what the operation answers; the journal types come from their cache.
 ''' </summary>
 Partial Public Class classServisiRM
 
