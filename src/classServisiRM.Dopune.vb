@@ -106,6 +106,23 @@ Partial Public Class classServisiRM
         End Try
     End Function
 
+    ''' <summary>
+    ''' Merges the calculations of the warehouse and document kind into one: the service's merge of
+    ''' the documents of a warehouse and kind, calculations counted as goods in. Its answer, shown
+    ''' when not empty; empty when done.
+    ''' </summary>
+    Friend Shared Function Kalkulacije_SpajanjeKalkulacija(ByVal Skladiste As Short, ByVal VD As VrsteDokumenata) As String
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            Kalkulacije_SpajanjeKalkulacija = Poruka(client.Zaduge_SpojiDokumente(gFirmaGUID, Skladiste, CShort(VD), True))
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classServisiRM-Kalkulacije_SpajanjeKalkulacija", ex.ToString)
+            Return ex.Message
+        End Try
+    End Function
+
 #End Region
 
 #Region " Inventure "
@@ -301,6 +318,133 @@ Partial Public Class classServisiRM
             client.Abort()
             Return "GREŠKA: " & ex.Message
         End Try
+    End Function
+
+#End Region
+
+#Region " Mobilni citaci "
+
+    ''' <summary>UNITECH (barkod, kol): "barcode,quantity" lines; every line gets the caller's partner.</summary>
+    Friend Shared Function Servis_Unitech2(ByVal Putanja As String, ByVal Partner As String) As DataTable
+        Return CitacUStavke(Putanja, ",", 0, 1, 2, Partner)
+    End Function
+
+    ''' <summary>UNITECH (partner,barkod,kol): "partner,barcode,quantity" lines.</summary>
+    Friend Shared Function Servis_Unitech(ByVal Putanja As String) As DataTable
+        Return CitacUStavke(Putanja, ",", 1, 2, 3, String.Empty)
+    End Function
+
+    ''' <summary>
+    ''' SYMBOL: "barcode;quantity" lines. The calling document (Posiljalac) is taken, but the file
+    ''' carries no field that depends on it.
+    ''' </summary>
+    Friend Shared Function Servis_Symbol(ByVal Putanja As String, ByVal Posiljalac As String) As DataTable
+        Return CitacUStavke(Putanja, ";", 0, 1, 2, String.Empty)
+    End Function
+
+    ''' <summary>METROLOGIC: "barcode,quantity" lines.</summary>
+    Friend Shared Function Servis_Metrologic(ByVal Putanja As String) As DataTable
+        Return CitacUStavke(Putanja, ",", 0, 1, 2, String.Empty)
+    End Function
+
+    ''' <summary>
+    ''' Reads the export file of a mobile reader into the table "stavke" (PARTNER, BARKOD, KOL) that
+    ''' the MobilniCitaci operations take: fields are numbered from 1, PoljePartner 0 means the
+    ''' partner comes from Partner; lines without a barcode are skipped. On a fault the message is
+    ''' shown and the table comes back empty.
+    ''' </summary>
+    Private Shared Function CitacUStavke(ByVal Putanja As String, ByVal Separator As String, ByVal PoljePartner As Integer, ByVal PoljeBarkod As Integer,
+                                         ByVal PoljeKol As Integer, ByVal Partner As String) As DataTable
+        Dim stavke As New DataTable("stavke")
+        stavke.Columns.Add("PARTNER", GetType(String))
+        stavke.Columns.Add("BARKOD", GetType(String))
+        stavke.Columns.Add("KOL", GetType(Decimal))
+        Dim citac As New clsCSVParse()
+        citac.FieldSeperator = Separator
+        citac.EncodingToUse = System.Text.Encoding.Default
+        citac.Filename = Putanja
+        If Not citac.Status Then
+            WarningMessage(citac.GetErrorMessage)
+            Return stavke
+        End If
+        Try
+            While citac.LoadNextLine
+                If citac.GetField(PoljeBarkod) <> "" Then
+                    stavke.Rows.Add(If(PoljePartner = 0, Partner, citac.GetField(PoljePartner)), citac.GetField(PoljeBarkod), CDec(citac.GetField(PoljeKol)))
+                End If
+            End While
+        Catch ex As Exception
+            WarningMessage(ex.Message)
+            stavke.Rows.Clear()
+        End Try
+        Return stavke
+    End Function
+
+#End Region
+
+#Region " Deklaracije cjenovnika "
+
+    ''' <summary>
+    ''' The declarations of the chosen price-list articles (their PLUs in SIF, the print table DT)
+    ''' as XML, saved where the user chooses.
+    ''' </summary>
+    Friend Shared Sub Servis_ExportDeklaracija_Cjenovnik_XML(ByVal SIF As String, ByVal Kolicinski As Boolean, ByVal DT As DataTable)
+        Dim ds As New DataSet("Deklaracije")
+        ds.Tables.Add(DeklaracijeCjenovnika(SIF, Kolicinski, DT))
+        Using ms As New IO.MemoryStream
+            ds.WriteXml(ms)
+            SnimiFajl(ms.ToArray, "DeklaracijaCjenovnik", "xml")
+        End Using
+    End Sub
+
+    ''' <summary>The same declarations as CSV: one line per article, every field ended by ";", UTF-16.</summary>
+    Friend Shared Sub Servis_ExportDeklaracija_Cjenovnik_CSV(ByVal SIF As String, ByVal Kolicinski As Boolean, ByVal DT As DataTable)
+        Dim sb As New System.Text.StringBuilder
+        For Each r As DataRow In DeklaracijeCjenovnika(SIF, Kolicinski, DT).Rows
+            sb.Append(String.Join(";", r.ItemArray) & ";" & vbCrLf)
+        Next
+        SnimiFajl(System.Text.Encoding.Unicode.GetBytes(sb.ToString), "DeklaracijaCjenovnik", "csv")
+    End Sub
+
+    ''' <summary>
+    ''' One declaration row per PLU of SIF, in SIF's order, with the fields of the program's own
+    ''' declaration CSV (auxiliary documents): the article, its producer, importer and country,
+    ''' no document number, the quantity twice (the row's KOL when Kolicinski, else 1), the print
+    ''' table's two prices in its order (SKC_CIJENA, SKC_CIJENADRUGA), tariff and its percent, the
+    ''' article's other data, the producer's address and contacts, this year, and an empty customs field.
+    ''' </summary>
+    Private Shared Function DeklaracijeCjenovnika(ByVal SIF As String, ByVal Kolicinski As Boolean, ByVal DT As DataTable) As DataTable
+        Dim dek As New DataTable("Deklaracija")
+        For Each polje As String In {"SIFRA", "NAZIV", "NAPOMENA", "JM", "KATBR", "PAKOVANJE", "PROIZVODJAC", "UVOZNIK", "ZEMLJA_PORIJEKLA", "DOKUMENT", "KOLICINA",
+                                     "KOLICINA_KARTICE", "CIJENA", "CIJENA_DRUGA", "TARIFA", "TARIFA_POSTO", "GRUPA", "GRUPA_NAZIV", "MASA_NETO", "MASA_BRUTO", "ZAPREMINA",
+                                     "MARKA", "RANG", "BREND", "ORG_BROJ", "CARINSKA_TARIFA", "ZAMJENSKI", "PROIZVODJAC_ADRESA", "PROIZVODJAC_POSTA", "PROIZVODJAC_TEL",
+                                     "PROIZVODJAC_FAX", "PROIZVODJAC_MAIL", "PROIZVODJAC_GRAD", "GODINA", "CARINA"}
+            dek.Columns.Add(polje, GetType(String))
+        Next
+        For Each plu As String In SIF.Split(","c)
+            Dim redovi As DataRow() = DT.Select("PLU = " & CInt(plu))
+            If redovi.Length = 0 Then Continue For
+            Dim kol As Object = If(Kolicinski, redovi(0)("KOL"), 1)
+            Using art As New classArtikal(NullToPrazno(redovi(0)("SKC_SIFRA")))
+                Dim drzava As DataRow = If(art.ZemljaPorijekla > 0, classDrzaveKantoniOpcine.cacheDrzave.Rows.Find(art.ZemljaPorijekla), Nothing)
+                Dim tarifa As DataRow = If(NullToPrazno(art.Tarifa) <> "", classTarife.cacheTarife.Rows.Find(art.Tarifa), Nothing)
+                Dim proizvodjac As String() = PartnerZaDeklaraciju(art.ProizvId)
+                dek.Rows.Add(art.Sifra, art.Naziv, art.Naziv2.Replace(vbCrLf, " "), art.JM, art.KatBr, art.Pakovanje, proizvodjac(0), PartnerZaDeklaraciju(art.Uvoznik)(0),
+                             If(drzava Is Nothing, "", drzava("DR_IME")), "", kol, kol, redovi(0)("SKC_CIJENA"), redovi(0)("SKC_CIJENADRUGA"), art.Tarifa,
+                             If(tarifa Is Nothing, "", tarifa("TAR_POSTO")), art.Grupa, art.GrupaNaziv, art.MasaNeto, art.MasaBruto, art.Zapremina, art.Marka, art.Rang,
+                             art.Brend, art.OrgBroj, art.CarinskaTarifa, art.Zamjenski, proizvodjac(1), proizvodjac(2), proizvodjac(3), proizvodjac(4), proizvodjac(5),
+                             proizvodjac(6), Today.Year, "")
+            End Using
+        Next
+        Return dek
+    End Function
+
+    ''' <summary>A partner's name, street, post code, phone, fax, e-mail and town; empty fields for no partner.</summary>
+    Private Shared Function PartnerZaDeklaraciju(ByVal Sifra As String) As String()
+        If NullToPrazno(Sifra) = "" Then Return {"", "", "", "", "", "", ""}
+        Using p As New classPartneri(Sifra)
+            Return {p.Naziv, p.Ulica, p.Zip, p.Tel, p.Fax, p.Email, p.GradIme}
+        End Using
     End Function
 
 #End Region
