@@ -425,11 +425,12 @@ Partial Public Class classServisiRM
             Dim redovi As DataRow() = DT.Select("PLU = " & CInt(plu))
             If redovi.Length = 0 Then Continue For
             Dim kol As Object = If(Kolicinski, redovi(0)("KOL"), 1)
-            Using art As New classArtikal(NullToPrazno(redovi(0)("SKC_SIFRA")))
+            Dim sifra As String = NullToPrazno(redovi(0)("SKC_SIFRA"))
+            Using art As New classArtikal(sifra)
                 Dim drzava As DataRow = If(art.ZemljaPorijekla > 0, classDrzaveKantoniOpcine.cacheDrzave.Rows.Find(art.ZemljaPorijekla), Nothing)
                 Dim tarifa As DataRow = If(NullToPrazno(art.Tarifa) <> "", classTarife.cacheTarife.Rows.Find(art.Tarifa), Nothing)
                 Dim proizvodjac As String() = PartnerZaDeklaraciju(art.ProizvId)
-                dek.Rows.Add(art.Sifra, art.Naziv, art.Naziv2.Replace(vbCrLf, " "), art.JM, art.KatBr, art.Pakovanje, proizvodjac(0), PartnerZaDeklaraciju(art.Uvoznik)(0),
+                dek.Rows.Add(sifra, art.Naziv, art.Naziv2.Replace(vbCrLf, " "), art.JM, art.KatBr, art.Pakovanje, proizvodjac(0), PartnerZaDeklaraciju(art.Uvoznik)(0),
                              If(drzava Is Nothing, "", drzava("DR_IME")), "", kol, kol, redovi(0)("SKC_CIJENA"), redovi(0)("SKC_CIJENADRUGA"), art.Tarifa,
                              If(tarifa Is Nothing, "", tarifa("TAR_POSTO")), art.Grupa, art.GrupaNaziv, art.MasaNeto, art.MasaBruto, art.Zapremina, art.Marka, art.Rang,
                              art.Brend, art.OrgBroj, art.CarinskaTarifa, art.Zamjenski, proizvodjac(1), proizvodjac(2), proizvodjac(3), proizvodjac(4), proizvodjac(5),
