@@ -450,6 +450,29 @@ Partial Public Class classServisiRM
 
 #End Region
 
+#Region " Prodaja i stanje artikla "
+
+    ''' <summary>
+    ''' The sales and stock of an article by warehouse between two dates, with the lowest purchase
+    ''' price as the message ("price#date"): to the form's PopulateGridProdaje_i_StanjaCallback(table,
+    ''' message); a failed call gives "ERROR: " and its text.
+    ''' </summary>
+    Friend Sub PopulateGridProdaje_i_Stanja(ByVal Sifra As String, ByVal OdDat As Date, ByVal DoDat As Date)
+        Dim dt As New DataTable
+        Dim sOdgovor As String = String.Empty
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            dt = client.ArtikalInfo_Datumi_ZaPripremniCjen(gFirmaGUID, Sifra, New Guid(GetUser.UserID), OdDat, DoDat, sOdgovor)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            sOdgovor = "ERROR: " & ex.Message
+        End Try
+        Javi("PopulateGridProdaje_i_StanjaCallback", dt, sOdgovor)
+    End Sub
+
+#End Region
+
 #Region " Glavna knjiga "
 
     ''' <summary>
