@@ -2,8 +2,9 @@
 ''' More service jobs of the goods documents: marks and customs numbers written onto existing
 ''' documents, invoices from calculations and from XML, calculation lines from orders and from a
 ''' GS transport file, work orders (by sales, sister sub-orders, splits, names, statuses, origin)
-''' and transfers from work orders. Each member calls its CloudRM5 or CloudRMServisi operation
-''' and hands back what the operation answers; the journal types come from their cache.
+''' and transfers from work orders, and the sales and stock of an article over a period, handed
+''' to the form's callback. Each member calls its CloudRM5 or CloudRMServisi operation and hands
+''' back what the operation answers; the journal types come from their cache.
 ''' </summary>
 Partial Public Class classServisiRM
 
