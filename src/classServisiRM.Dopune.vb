@@ -2,8 +2,9 @@
 ''' More service jobs of the goods documents: marks and customs numbers written onto existing
 ''' documents, invoices from calculations and from XML, calculation lines from orders and from a
 ''' GS transport file, work orders (by sales, sister sub-orders, splits, names, statuses, origin)
-''' and transfers from work orders. Each member calls its CloudRM5 or CloudRMServisi operation
-''' and hands back what the operation answers; the journal types come from their cache.
+''' and transfers from work orders, and the sales and stock of an article over a period, handed
+''' to the form's callback. Each member calls its CloudRM5 or CloudRMServisi operation and hands
+''' back what the operation answers; the journal types come from their cache.
 ''' </summary>
 Partial Public Class classServisiRM
 
@@ -447,6 +448,29 @@ Partial Public Class classServisiRM
             Return {p.Naziv, p.Ulica, p.Zip, p.Tel, p.Fax, p.Email, p.GradIme}
         End Using
     End Function
+
+#End Region
+
+#Region " Prodaja i stanje artikla "
+
+    ''' <summary>
+    ''' The sales and stock of an article by warehouse between two dates, with the lowest purchase
+    ''' price as the message ("price#date"): to the form's PopulateGridProdaje_i_StanjaCallback(table,
+    ''' message); a failed call gives "ERROR: " and its text.
+    ''' </summary>
+    Friend Sub PopulateGridProdaje_i_Stanja(ByVal Sifra As String, ByVal OdDat As Date, ByVal DoDat As Date)
+        Dim dt As New DataTable
+        Dim sOdgovor As String = String.Empty
+        Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
+        Try
+            dt = client.ArtikalInfo_Datumi_ZaPripremniCjen(gFirmaGUID, Sifra, New Guid(GetUser.UserID), OdDat, DoDat, sOdgovor)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            sOdgovor = "ERROR: " & ex.Message
+        End Try
+        Javi("PopulateGridProdaje_i_StanjaCallback", dt, sOdgovor)
+    End Sub
 
 #End Region
 
