@@ -366,4 +366,87 @@ Partial Public Class FaktureForm
         Me.Text = NaslovForme
     End Sub
 
+    ''' <summary>
+    ''' The real-estate status of the invoice (fills cboRMZ_POS_STATUS; its index is RMZ_POS_STATUS,
+    ''' which LoadZaglavlje sets and SnimiZaglavlje reads): the values 0, 1 and 2 the program gives it.
+    ''' </summary>
+    Private Sub PopulatecboRMZ_POS_STATUS()
+        For i As Integer = 0 To 2
+            cboRMZ_POS_STATUS.Properties.Items.Add(CStr(i))
+        Next
+        cboRMZ_POS_STATUS.SelectedIndex = 0
+    End Sub
+
+    ''' <summary>
+    ''' The offline print data (writes printDS; reads the focused header row and the line grid): the
+    ''' table "Faktura" that RMFakturaJUR otherwise gets from PrintFaktura, one row per line with the
+    ''' header fields repeated.
+    ''' </summary>
+    Private Sub PripremiPrintDS(ByVal ZagID As Integer)
+        Dim ds As New RMIzvjestaji
+        Dim zag As DataRow = GVZag.GetFocusedDataRow()
+        Dim sta As DataTable = TryCast(GCSta.DataSource, DataTable)
+        printDS = ds
+        If zag Is Nothing OrElse sta Is Nothing Then Exit Sub
+        Dim rbr As Integer = 0
+        For Each s As DataRow In sta.Rows
+            If s.RowState = DataRowState.Deleted Then Continue For
+            rbr += 1
+            Dim r As DataRow = ds.Faktura.NewRow
+            r("FAZID") = ZagID
+            r("DOK") = Polje(zag, "RMZ_DOK")
+            r("DATDOK") = Polje(zag, "RMZ_DATDOK")
+            r("PARTNER_SIFRA") = Polje(zag, "RMZ_PARTNER")
+            r("PARTNER_NAZIV") = Polje(zag, "PARTNERNAZIV")
+            r("OBRJED_SIFRA") = Polje(zag, "RMZ_OBRJED")
+            r("NARUDZBA_BROJ") = Polje(zag, "RMZ_NARUDZBA")
+            r("NARUDZBA_DATUM") = Polje(zag, "RMZ_DATNARUDZBE")
+            r("DPO") = Polje(zag, "RMZ_DPO")
+            r("PRIMALAC_OPIS") = Polje(zag, "PRIMALACNAZIV")
+            r("NAPOMENA") = Polje(zag, "RMZ_NAPOMENA")
+            r("VALUTA") = Polje(zag, "RMZ_VALUTA")
+            r("OTPREMNICE") = Polje(zag, "RMZ_DOKPRATECI")
+            r("DATUM_OTPREME") = Polje(zag, "RMZ_DATDOKPRATECI")
+            r("FISKLANI_ISJECAK") = Polje(zag, "RMZ_BF")
+            r("KONTO") = Polje(zag, "RMZ_SKLADISTE")
+            r("OZNAKA") = Polje(zag, "RMZ_POS_SIFRAOSIGURANJA")
+            r("VOZAC") = Polje(zag, "RMZ_VOZAC")
+            r("UPLATA") = Polje(zag, "RMZ_UPLATA")
+            r("RMZ_ISPORUKA_NACIN") = Polje(zag, "RMZ_ISPORUKA_NACIN")
+            r("RMZ_ISPORUKA_STATUS") = Polje(zag, "RMZ_ISPORUKA_STATUS")
+            r("RMZ_ISPORUKA_BESPLATNA") = Polje(zag, "RMZ_ISPORUKA_BESPLATNA")
+            r("FASID") = Polje(s, "RMS_ID")
+            r("RBR") = rbr
+            r("ARTIKAL_SIFRA") = Polje(s, "RMS_SIFRA")
+            r("ARTIKAL_BARKOD") = Polje(s, "RMS_UNESENIBARKOD")
+            r("ARTIKAL_NAZIV") = Polje(s, "ART_NAZIV")
+            r("ARTIKAL_JM") = Polje(s, "ART_JM")
+            r("ARTIKAL_KAT") = Polje(s, "ART_KATBR")
+            r("ARTIKAL_GRUPA") = Polje(s, "ART_GRUPA")
+            r("ART_ZAMJENSKI") = Polje(s, "ART_ZAMJENSKI")
+            r("KOL") = Polje(s, "RMS_IZLAZ")
+            r("NC") = Polje(s, "RMS_NC")
+            r("MARZA") = Polje(s, "RMS_MARZA")
+            r("CIJENABEZ") = Polje(s, "RMS_VPC")
+            r("CIJENASA") = Polje(s, "RMS_MPC")
+            r("POPUSTPOS") = Polje(s, "RMS_POPUSTPOS")
+            r("POPUST") = Polje(s, "RMS_POPUSTV")
+            r("POPUSTPOSRACUNICA") = Polje(s, "RMS_POPUSTRACUNICA")
+            r("POPUSTOPIS") = Polje(s, "RMS_POPUSTOPIS")
+            r("TARIFA") = Polje(s, "RMS_TARIFA")
+            r("POREZ") = Polje(s, "RMS_POREZ")
+            r("IZNOSBEZ") = Polje(s, "RMS_IZLAZVPV")
+            r("IZNOSSA") = Polje(s, "RMS_IZLAZMPV")
+            r("ROKTRAJANJA") = Polje(s, "RMS_ROK")
+            r("GARANCIJA") = Polje(s, "RMS_GARANCIJA")
+            ds.Faktura.Rows.Add(r)
+        Next
+    End Sub
+
+    ''' <summary>The value of a column the row's table has, DBNull otherwise.</summary>
+    Private Shared Function Polje(ByVal dr As DataRow, ByVal Kolona As String) As Object
+        If dr.Table.Columns.Contains(Kolona) Then Return dr(Kolona)
+        Return DBNull.Value
+    End Function
+
 End Class

@@ -43,4 +43,56 @@ Partial Public Class FaktureServisiForm
         btnCancel.Text = LR(15, 0)
     End Sub
 
+    ''' <summary>
+    ''' The wizard's candidates (writes GControl) by sender: customer orders for "Fakture", the
+    ''' journal invoices of this kind for "ViseFaktura" and "PromjenaPartnera", and the open work
+    ''' orders of the warehouse for "FakturaServisni", "FakturaRN" and "FakturaVozila", each from the
+    ''' service's "ZaServise" list of that kind (this year and month, this warehouse).
+    ''' </summary>
+    Private Sub PopulateGridFaktureServisi()
+        Dim dt As DataTable = Nothing
+        Dim sMessage As String = String.Empty
+        SetHourGlass(True)
+        Try
+            Select Case myPosiljalac
+                Case "Fakture", "ViseFaktura", "PromjenaPartnera"
+                    Dim ws As New CloudRM.CloudRMClient
+                    ws.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+                    ws.ClientCredentials.UserName.Password = gAutoLoginPassword
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRM"))
+                    If myPosiljalac = "Fakture" Then
+                        dt = ws.PopulateGridNarudzbuKupacaZaServise(gFirmaGUID, CShort(Year(Now)), CStr(mySkladiste), CShort(Month(Now)), CShort(myVrstaDokumenta), CShort(myVrstaSkladista), GetUser.UserID, sMessage)
+                    Else
+                        dt = ws.PopulateGridDnevnihFakturaZaServise(gFirmaGUID, CShort(Year(Now)), CStr(mySkladiste), CShort(Month(Now)), CShort(myVrstaDokumenta), CShort(myVrstaSkladista), GetUser.UserID, sMessage)
+                    End If
+                    ws.Close()
+                Case "FakturaServisni", "FakturaRN", "FakturaVozila"
+                    Dim ws As New CloudRMServisi.CloudRMServisiClient
+                    ws.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+                    ws.ClientCredentials.UserName.Password = gAutoLoginPassword
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRMServisi"))
+                    Select Case myPosiljalac
+                        Case "FakturaServisni"
+                            dt = ws.PopulateGridRNServisaZaServise(gFirmaGUID, CStr(mySkladiste), sMessage)
+                        Case "FakturaRN"
+                            dt = ws.PopulateGridRNZaServise(gFirmaGUID, CStr(mySkladiste), sMessage)
+                        Case Else
+                            dt = ws.PopulateGridRNZaVozila(gFirmaGUID, CStr(mySkladiste), sMessage)
+                    End Select
+                    ws.Close()
+            End Select
+        Catch ex As System.Net.WebException
+            SetHourGlass(False)
+            GlobalWebServiceMessage()
+            Exit Sub
+        Catch ex As Exception
+            SetHourGlass(False)
+            GlobalServiceMessage("FaktureServisiForm_PopulateGridFaktureServisi", ex.ToString)
+            Exit Sub
+        End Try
+        SetHourGlass(False)
+        If Not String.IsNullOrEmpty(sMessage) Then WarningMessage(sMessage)
+        If dt IsNot Nothing Then GControl.DataSource = dt
+    End Sub
+
 End Class

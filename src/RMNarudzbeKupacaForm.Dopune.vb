@@ -237,4 +237,69 @@ Partial Public Class RMNarudzbeKupacaForm
         txtDodatniOpis.TabStop = Not brziUnosStavki
     End Sub
 
+    ''' <summary>A pro-forma (VD 3x) from the focused order, through KreirajIzNarudzbe.</summary>
+    Private Sub KreirajPredracun()
+        KreirajIzNarudzbe(30)
+    End Sub
+
+    ''' <summary>An invoice (VD 2x) from the focused order, through KreirajIzNarudzbe.</summary>
+    Private Sub KreirajFakturu()
+        KreirajIzNarudzbe(20)
+    End Sub
+
+    ''' <summary>A transfer (VD 5x) from the focused order, through KreirajIzNarudzbe.</summary>
+    Private Sub KreirajPrijenosnicu()
+        KreirajIzNarudzbe(50)
+    End Sub
+
+    ''' <summary>
+    ''' Makes a new document from the focused order (reads its header row and the line grid; writes
+    ''' nothing on the screen): FaktServis_SnimanjeNoveFakture gets the header as tblRMZag with
+    ''' RMZ_VD set to the new kind (the tens of Desetica plus the warehouse kind, as VrsteDokumenata
+    ''' numbers them: 21/31/51 wholesale, 22/32/52 retail, 23/33/53 production) and the lines as
+    ''' tblRMSta, with izNarudzbeJe; the service's message is shown.
+    ''' </summary>
+    Private Sub KreirajIzNarudzbe(ByVal Desetica As Short)
+        If GVZag.FocusedRowHandle < 0 Then Exit Sub
+        If trenutnoPravo < 2 Then
+            WarningMessage(LR(2179, -1))
+            Exit Sub
+        End If
+        Dim zag As DataRow = GVZag.GetFocusedDataRow()
+        Dim sta As DataTable = TryCast(GCSta.DataSource, DataTable)
+        If zag Is Nothing OrElse sta Is Nothing OrElse sta.Rows.Count = 0 Then Exit Sub
+
+        Dim xDS As New DataSet
+        Dim tZag As DataTable = zag.Table.Clone
+        tZag.TableName = "tblRMZag"
+        tZag.ImportRow(zag)
+        tZag.Rows(0)("RMZ_VD") = CShort(Desetica + CShort(_vrstaSkladista))
+        xDS.Tables.Add(tZag)
+        Dim tSta As DataTable = sta.Copy
+        tSta.TableName = "tblRMSta"
+        xDS.Tables.Add(tSta)
+
+        Dim sMsg As String = String.Empty
+        SetHourGlass(True)
+        Try
+            Dim ws As New CloudRM.CloudRMClient
+            ws.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+            ws.ClientCredentials.UserName.Password = gAutoLoginPassword
+            ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRM"))
+            ws.FaktServis_SnimanjeNoveFakture(gFirmaGUID, xDS, isNew:=True, PostojeciID:=0, VrstaSkldista:=CShort(_vrstaSkladista),
+                                              bSpojiKolicine:=False, izNarudzbeJe:=True, sMsg:=sMsg)
+            ws.Close()
+        Catch ex As System.Net.WebException
+            SetHourGlass(False)
+            GlobalWebServiceMessage()
+            Exit Sub
+        Catch ex As Exception
+            SetHourGlass(False)
+            GlobalServiceMessage("FaktServis_SnimanjeNoveFakture", ex.ToString)
+            Exit Sub
+        End Try
+        SetHourGlass(False)
+        If Not String.IsNullOrEmpty(sMsg) Then MyNotePad(sMsg)
+    End Sub
+
 End Class
