@@ -44,7 +44,8 @@ Partial Public Class FaktureServisiForm
     End Sub
 
     ''' <summary>
-    ''' The wizard's candidates (writes GControl) by sender: customer orders for "Fakture", the
+    ''' The wizard's candidates (writes GControl) by sender: for "Fakture" the pro-formas on the
+    ''' pro-forma screens (which pass their focused one) and customer orders elsewhere, the
     ''' journal invoices of this kind for "ViseFaktura" and "PromjenaPartnera", and the open work
     ''' orders of the warehouse for "FakturaServisni", "FakturaRN" and "FakturaVozila", each from the
     ''' service's "ZaServise" list of that kind (this year and month, this warehouse).
@@ -60,10 +61,14 @@ Partial Public Class FaktureServisiForm
                     ws.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
                     ws.ClientCredentials.UserName.Password = gAutoLoginPassword
                     ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRM"))
-                    If myPosiljalac = "Fakture" Then
-                        dt = ws.PopulateGridNarudzbuKupacaZaServise(gFirmaGUID, CShort(Year(Now)), CStr(mySkladiste), CShort(Month(Now)), CShort(myVrstaDokumenta), CShort(myVrstaSkladista), GetUser.UserID, sMessage)
+                    Dim God As Short = CShort(Year(Now)), Mje As Short = CShort(Month(Now))
+                    Dim VD As Short = CShort(myVrstaDokumenta), VS As Short = CShort(myVrstaSkladista)
+                    If myPosiljalac = "Fakture" AndAlso VD \ 10 = 3 Then ' 31/32/33: the pro-forma kinds
+                        dt = ws.PopulateGridPredracunaZaServise(gFirmaGUID, God, CStr(mySkladiste), Mje, VD, VS, GetUser.UserID, sMessage)
+                    ElseIf myPosiljalac = "Fakture" Then
+                        dt = ws.PopulateGridNarudzbuKupacaZaServise(gFirmaGUID, God, CStr(mySkladiste), Mje, VD, VS, GetUser.UserID, sMessage)
                     Else
-                        dt = ws.PopulateGridDnevnihFakturaZaServise(gFirmaGUID, CShort(Year(Now)), CStr(mySkladiste), CShort(Month(Now)), CShort(myVrstaDokumenta), CShort(myVrstaSkladista), GetUser.UserID, sMessage)
+                        dt = ws.PopulateGridDnevnihFakturaZaServise(gFirmaGUID, God, CStr(mySkladiste), Mje, VD, VS, GetUser.UserID, sMessage)
                     End If
                     ws.Close()
                 Case "FakturaServisni", "FakturaRN", "FakturaVozila"
