@@ -69,7 +69,7 @@ Public Class EventTests
 
     <Fact>
     Public Sub FaktureFormPackageBoxSwitchesTheQuantityCaption()
-        Using f As New FaktureForm()
+        Using f As New FaktureForm(VrsteDokumenata.VeleprodajneFakture, VrsteSkladista.VeleprodajnoSkladiste)
             f.chkKolicina.Checked = True
             Assert.Equal(modPomocneFunkcije.LR(2038), f.lblKolicina.Text)
             f.chkKolicina.Checked = False
