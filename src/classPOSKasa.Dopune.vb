@@ -151,10 +151,6 @@ Partial Public Class classPOSKasa
     ''' deletes (Cache_Delete "POSM"). False, with the reason in sPoruka, when nothing was saved.
     ''' </summary>
     Friend Function SnimiRacunUMemoriju(ByVal Kupac As KupacPrimalacStrukturaPOS, ByVal DTStavke As DataTable, ByVal Skladiste As Short, ByVal Kasa As Short, ByVal IDKartice As Integer, ByRef sPoruka As String) As Boolean
-        If XML_Cache("POSM") IsNot Nothing Then
-            sPoruka = "U memoriji već postoji račun. Prvo njega učitajte iz memorije!"
-            Return False
-        End If
         Dim ds As New DataSet("POSM")
         Dim dtSta As DataTable = DTStavke.Copy()
         dtSta.TableName = "Stavke"
