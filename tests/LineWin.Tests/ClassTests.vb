@@ -103,10 +103,6 @@ Public Class ClassTests
         Assert.EndsWith(" km", LocationHelper.formatDistanceBetween(km * 1000))
     End Sub
 
-#If ISSUE8_CLASSES Then
-    ' These need classes that are still on src/NotYetBuilt.props (they wait for the modules and the
-    ' DevExpress stand-in); define ISSUE8_CLASSES once classSklad and classPartneri are in the
-    ' build.
 
     <Fact>
     Public Sub WarehouseLookupKeepsActiveWarehousesOfTheKindAndLeavesOneOut()
@@ -136,9 +132,10 @@ Public Class ClassTests
         dt.Columns.Add("P_NAZIV", GetType(String))
         dt.Columns.Add("P_TIP", GetType(String))
         dt.Columns.Add("P_AKTIVNO", GetType(Boolean))
-        dt.Rows.Add("K1", "Kupac", "254", True)
-        dt.Rows.Add("R1", "Radnik", "256", True)
-        dt.Rows.Add("K2", "Stari kupac", "255", False)
+        dt.Columns.Add("P_UPOZORENJE", GetType(String))
+        dt.Rows.Add("K1", "Kupac", "254", True, "")
+        dt.Rows.Add("R1", "Radnik", "256", True, "")
+        dt.Rows.Add("K2", "Stari kupac", "255", False, "")
         dt.PrimaryKey = New DataColumn() {dt.Columns("P_SIFRA")}
         classPartneri.cachePartneri = dt
 
@@ -149,6 +146,5 @@ Public Class ClassTests
         Assert.Equal("", New classPartneri("K2", True).Naziv)
     End Sub
 
-#End If
 
 End Class

@@ -7,11 +7,7 @@ Imports Microsoft.Win32
 ' till's printer choice offering the printers registered for OPOS (the POS for .NET stand-in).
 Public Class DeviceTests
 
-#If DEVICE_DRIVERS Then
-    ' The drivers and the till forms are still on src/NotYetBuilt.props (they wait for the module
-    ' members, classPartneri and the DevExpress stand-in); define DEVICE_DRIVERS once classNSCtxt
-    ' and TouchPOSPomPrinteri are in the build. (Mono's registry keeps key names in lower case, so the
-    ' test's printer has a lower-case name.)
+    ' Mono's registry keeps key names in lower case, so the test's printer has a lower-case name.
 
     ''' <summary>
     ''' The items of a till sale as the till's grid holds them, with the fiscal settings pointing at
@@ -86,6 +82,5 @@ Public Class DeviceTests
             Registry.LocalMachine.DeleteSubKeyTree(KLJUC & "0kasatest", False)
         End Try
     End Sub
-#End If
 
 End Class
