@@ -191,4 +191,38 @@ Partial Public Class ObracunPlataForm
         dt.AcceptChanges()
     End Sub
 
+    ''' <summary>"neObradjeno" (0) or "sVi" (1): which payrolls the list shows (classPlateZAG.PopulateGridZag's filter).</summary>
+    Private Sub rgChecks_EditValueChanged(sender As Object, e As EventArgs) Handles rgChecks.EditValueChanged
+        myPRIKAZ = CShort(rgChecks.EditValue)
+        gcObracuni.DataSource = classPlateZAG.PopulateGridZag(myPRIKAZ)
+    End Sub
+
+    ''' <summary>Choosing the entity resets the header editor for it (NovoZaglavlje relies on this when it switches back to FBiH).</summary>
+    Private Sub rgEntiteti_SelectedIndexChanged(sender As Object, e As EventArgs) Handles rgEntiteti.SelectedIndexChanged
+        ClearZaglavlje(rgEntiteti.SelectedIndex = 0)
+    End Sub
+
+    ''' <summary>The levy calculator for the header's period; its amount goes into cePLZ_INVAL_IZNOS.</summary>
+    Private Sub lblPLZ_INVAL_IZNOS_Click(sender As Object, e As EventArgs) Handles lblPLZ_INVAL_IZNOS.Click
+        Dim f As New ObracunPlataInvalidi With {.Owner = Me, .myGodina = CInt(NullToNula(txtPLZ_GODINA.EditValue)), .myMjesec = CInt(NullToNula(lookupPLZ_MJESEC.EditValue)),
+                                               .myCallBack = Sub(iznos As Decimal) cePLZ_INVAL_IZNOS.EditValue = iznos}
+        f.ShowDialog()
+    End Sub
+
+    ''' <summary>The XML file to import, picked like the screen's other import panels.</summary>
+    Private Sub btnBrowseXML_Click(sender As Object, e As EventArgs) Handles btnBrowseXML.Click
+        OpenFD.FileName = ""
+        If OpenFD.ShowDialog() = Windows.Forms.DialogResult.OK Then txtImportXML.Text = OpenFD.FileName
+    End Sub
+
+    ''' <summary>A right-click on a column header of the lines opens the layout menu, as on the sibling screens.</summary>
+    Private Sub GVSta_MouseDown(sender As Object, e As MouseEventArgs) Handles GVSta.MouseDown
+        If e.Button <> MouseButtons.Right Then Return
+        Dim hi As DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitInfo = GVSta.CalcHitInfo(New Point(e.X, e.Y))
+        If hi.HitTest <> DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitTest.Column Then Return
+        Dim meni As New GridViewGoreLijevoMenu(GVSta)
+        meni.Init(hi)
+        meni.Show(hi.HitPoint)
+    End Sub
+
 End Class
