@@ -12,4 +12,29 @@ Partial Public Class SkladForm
         End Set
     End Property
 
+    ''' <summary>The deposit amount is entered only when the warehouse uses deposits (the designer leaves it disabled).</summary>
+    Private Sub cePologSeKoristi_CheckedChanged(sender As Object, e As EventArgs) Handles cePologSeKoristi.CheckedChanged
+        ceIznosPologa.Enabled = cePologSeKoristi.Checked
+    End Sub
+
+    ''' <summary>The amount for promotions is entered only when coupons are given for promotions.</summary>
+    Private Sub ceKuponZaAkcije_CheckedChanged(sender As Object, e As EventArgs) Handles ceKuponZaAkcije.CheckedChanged
+        ceIznosZaAkcije.Enabled = ceKuponZaAkcije.Checked
+    End Sub
+
+    ''' <summary>The partner for points is entered only when coupons are given for points.</summary>
+    Private Sub ceKuponZaBodove_CheckedChanged(sender As Object, e As EventArgs) Handles ceKuponZaBodove.CheckedChanged
+        txtPartnerZaBodove.Enabled = ceKuponZaBodove.Checked
+    End Sub
+
+    ''' <summary>The list, with the title and firm that PrintableComponent1_CreateReportHeaderArea draws.</summary>
+    Private Sub btnPrintaj_Click(sender As Object, e As EventArgs) Handles btnPrintaj.Click
+        PrintableComponent1.ShowRibbonPreview(Me.LookAndFeel)
+    End Sub
+
+    Private Sub btnIzlaz_Click(sender As Object, e As EventArgs) Handles btnIzlaz.Click
+        Sviraj("IZLAZ")
+        Me.Close()
+    End Sub
+
 End Class

@@ -46,4 +46,169 @@ Partial Public Class UgovoriODForm
         ButtonsEnabled()
     End Sub
 
+    Private Sub UgovoriODForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' The list shows the contracts of the user's year: choosing the year loads the grid.
+        isLoading = False
+        LockBasicWindow(False)
+        PopulateCboGodine()
+    End Sub
+
+    Private Sub btnNoviIzmjeniBrisi_Click(sender As Object, e As EventArgs) Handles btnNovi.Click, btnIzmjeni.Click, btnBrisi.Click
+        If sender Is btnNovi Then Novi() Else If sender Is btnIzmjeni Then Izmjeni() Else Brisi()
+    End Sub
+
+    Private Sub btnPrintaj_Click(sender As Object, e As EventArgs) Handles btnPrintaj.Click
+        PrintableComponentLink1.ShowRibbonPreview(Me.LookAndFeel)
+    End Sub
+
+    Private Sub btnIzlaz_Click(sender As Object, e As EventArgs) Handles btnIzlaz.Click
+        ' In the editor this cancels the entry and returns to the list instead of closing the form.
+        If isLockedWindow Then
+            Sviraj("OTKAZ")
+            LockBasicWindow(False)
+            ButtonsEnabled()
+            Return
+        End If
+        Sviraj("IZLAZ")
+        Me.Close()
+    End Sub
+
+    Private Sub GView_KeyDown(sender As Object, e As KeyEventArgs) Handles GView.KeyDown
+        If e.KeyCode = Keys.Enter Then Izmjeni() Else If e.KeyCode = Keys.Delete Then Brisi()
+    End Sub
+
+    Private Sub GView_RowClick(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowClickEventArgs) Handles GView.RowClick
+        If e.Button = MouseButtons.Left AndAlso e.Clicks >= 2 AndAlso e.RowHandle >= 0 Then Izmjeni()
+    End Sub
+
+    ''' <summary>The posting panel; btnKreiraj posts the selected contracts, btnOtkaziFinNalog closes it.</summary>
+    Private Sub btnKnjizi_Click(sender As Object, e As EventArgs) Handles btnKnjizi.Click
+        If GView.SelectedRowsCount = 0 Then
+            WarningMessage(LR(175))
+            Return
+        End If
+        GroupControlFinNalog.Visible = True
+        GroupControlFinNalog.BringToFront()
+    End Sub
+
+    Private Sub btnOtkaziFinNalog_Click(sender As Object, e As EventArgs) Handles btnOtkaziFinNalog.Click
+        GroupControlFinNalog.Visible = False
+    End Sub
+
+    ''' <summary>Posts the selected contracts (SolreRel UgovoriOD_Knjizi, which answers with a message when it fails) and reloads the year.</summary>
+    Private Sub btnKreiraj_Click(sender As Object, e As EventArgs) Handles btnKreiraj.Click
+        Dim niz As String = SelektovaniUgovori()
+        If niz = "" Then Return
+        If Pozovi(Prijavi(New SolreRel.SolreRelClient, "SolreRel"), Function(ws) ws.UgovoriOD_Knjizi(gFirmaGUID, niz), "UgovoriODForm-Knjizi") Then
+            Sviraj("STAVKA")
+            GroupControlFinNalog.Visible = False
+            PopulateGrid(cboGodinaOd.SelectedIndex + 2010)
+            OsvjeziToDo()
+        End If
+    End Sub
+
+    ''' <summary>Copies the selected contracts (SolreRel UgovoriOD_Kopiraj) and reloads the year.</summary>
+    Private Sub btnKopiraj_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnKopiraj.ItemClick
+        Dim niz As String = SelektovaniUgovori()
+        If niz = "" Then Return
+        If Pozovi(Prijavi(New SolreRel.SolreRelClient, "SolreRel"), Function(ws)
+                                                                     Dim poruka As String = String.Empty
+                                                                     ws.UgovoriOD_Kopiraj(gFirmaGUID, niz, poruka)
+                                                                     Return poruka
+                                                                 End Function, "UgovoriODForm-Kopiraj") Then PopulateGrid(cboGodinaOd.SelectedIndex + 2010)
+    End Sub
+
+    ''' <summary>The PDN form of the selected contracts.</summary>
+    Private Sub btnPrintPDN_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPrintPDN.ItemClick
+        Dim niz As String = SelektovaniUgovori()
+        If niz = "" Then Return
+        Dim pt As New DevExpress.XtraReports.UI.ReportPrintTool(New UgovoriPDNReport(niz))
+        pt.ShowRibbonPreview()
+    End Sub
+
+    ''' <summary>The UG_IDs of the selected rows joined by commas, as the services take them; empty (with a warning) when none is selected.</summary>
+    Private Function SelektovaniUgovori() As String
+        Dim niz As String = String.Join(",", GView.GetSelectedRows().Where(Function(r) r >= 0).Select(Function(r) CStr(GView.GetRowCellValue(r, colUG_ID))))
+        If niz = "" Then WarningMessage(LR(175))
+        Return niz
+    End Function
+
+    ''' <summary>An empty contract of the user's year in the editor, with the entity's rates.</summary>
+    Private Sub Novi()
+        isNew = True
+        myID = 0
+        isLoading = True
+        For Each t As DevExpress.XtraEditors.TextEdit In New DevExpress.XtraEditors.TextEdit() {txtBroj, txtPartner, txtObrJed, txtNapomena, txtNazivPosla}
+            t.Text = ""
+        Next
+        lbnPartner.Text = ""
+        lbnObrJed.Text = ""
+        For Each c As DevExpress.XtraEditors.CalcEdit In New DevExpress.XtraEditors.CalcEdit() {ceBrutoII, ceVoda, ceNepogode, cePIO, ceBruto, ceOlaksica, ceOsnovica, ceZDR, ceOsnovicaPoreza, cePorez, ceNeto}
+            c.EditValue = FMDec(0, 2)
+        Next
+        deDatum.EditValue = Date.Today
+        deDatumZavrsetka.EditValue = Nothing
+        deDatumIsplate.EditValue = Nothing
+        cboVrstaPosla.EditValue = Nothing
+        isLoading = False
+        chkNerezidenti_CheckedChanged(chkNerezidenti, EventArgs.Empty)
+        LockBasicWindow(True)
+        txtBroj.Focus()
+    End Sub
+
+    ''' <summary>The focused contract in the editor, with its stored rates (the reverse of Snimi).</summary>
+    Private Sub Izmjeni()
+        If Not btnIzmjeni.Enabled OrElse GView.FocusedRowHandle < 0 Then Return
+        Dim row As DataRow = GView.GetDataRow(GView.FocusedRowHandle)
+        isNew = False
+        myID = CInt(row("UG_ID"))
+        isLoading = True
+        txtBroj.Text = NullToPrazno(row("UG_BROJ"))
+        deDatum.EditValue = row("UG_DATUM")
+        rgEntiteti.EditValue = row("UG_ENTITET")
+        rgVrsta.EditValue = row("UG_VD")
+        txtPartner.Text = NullToPrazno(row("UG_PARTNER"))
+        lbnPartner.Text = NullToPrazno(row("Partner"))
+        txtObrJed.Text = NullToPrazno(row("UG_OBRJED"))
+        lbnObrJed.Text = NullToPrazno(row("ObrJed"))
+        ceBrutoII.EditValue = row("UG_BRUTOII")
+        ceVoda.EditValue = row("UG_PORV")
+        ceNepogode.EditValue = row("UG_PORN")
+        cePIOPosto.EditValue = row("UG_PIOPOSTO")
+        cePIO.EditValue = row("UG_PIOIZNOS")
+        ceBruto.EditValue = row("UG_BRUTO")
+        ceOlaksicaPosto.EditValue = row("UG_OLAKSICAPOSTO")
+        ceOlaksica.EditValue = row("UG_OLAKSICAIZNOS")
+        ceOsnovica.EditValue = row("UG_OSNOVICA")
+        ceZDRPosto.EditValue = row("UG_ZDRPOSTO")
+        ceZDR.EditValue = row("UG_ZDRIZNOS")
+        ceOsnovicaPoreza.EditValue = row("UG_OSNOVICAPOREZ")
+        cePorezPosto.EditValue = row("UG_POREZPOSTO")
+        cePorez.EditValue = row("UG_POREZIZNOS")
+        ceNeto.EditValue = row("UG_NETO")
+        txtNapomena.Text = NullToPrazno(row("UG_NAPOMENA"))
+        deDatumZavrsetka.EditValue = If(IsDBNull(row("UG_DATUMZAVRSETKA")), Nothing, row("UG_DATUMZAVRSETKA"))
+        deDatumIsplate.EditValue = If(IsDBNull(row("UG_DATUMISPLATE")), Nothing, row("UG_DATUMISPLATE"))
+        txtNazivPosla.Text = NullToPrazno(row("UG_NAZIVPOSLA"))
+        cboVrstaPosla.EditValue = row("UG_VRSTAPOSLA")
+        isLoading = False
+        myRowIndex = GView.FocusedRowHandle
+        LockBasicWindow(True)
+        txtBroj.Focus()
+    End Sub
+
+    ''' <summary>Deletes the selected contracts after the question (SolreRel UgovoriOD_Brisi) and reloads the year.</summary>
+    Private Sub Brisi()
+        If Not btnBrisi.Enabled Then Return
+        Dim niz As String = SelektovaniUgovori()
+        If niz = "" Then Return
+        ShowYesNo(LR(2362) & " " & niz, "", LR(21), False)
+        If gYesNo = 0 Then Return
+        If Pozovi(Prijavi(New SolreRel.SolreRelClient, "SolreRel"), Function(ws)
+                                                                     Dim poruka As String = String.Empty
+                                                                     ws.UgovoriOD_Brisi(gFirmaGUID, niz, poruka)
+                                                                     Return poruka
+                                                                 End Function, "UgovoriODForm-Brisi") Then PopulateGrid(cboGodinaOd.SelectedIndex + 2010)
+    End Sub
+
 End Class

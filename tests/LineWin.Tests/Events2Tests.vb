@@ -1,0 +1,38 @@
+Imports System.IO
+Imports LineWin
+
+' Handlers joined for issue 16 on the screens that EventTests does not cover: the event is raised on the
+' screen's own control and the screen's handler does its job, against the stand-in cloud server
+' (stubs/CloudServer) on the port of the address the program calls (modPomocneFunkcije.CloudBaseAddress).
+Public Class Events2Tests
+    Implements IDisposable
+
+    Private ReadOnly server As CloudServer.Server
+
+    Public Sub New()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, Nothing, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+        modConstants.gFirmaGUID = "7d0c4e1a92b34f6a8e5b1c2d3f4a5b6c"
+        modConstants.gOnlineOffLine = 1
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        server.Stop()
+    End Sub
+
+    <Fact>
+    Public Sub Obrazac1450FormPrintajInTheEditorSavesTheFormToTheList()
+        Using f As New Obrazac1450Form()
+            f.Show()
+            f.btnNovi.PerformClick()
+            Assert.True(f.xTC.Visible)
+            f.t04BR.Text = "7"
+            f.t01A.Text = "Firma d.o.o."
+            f.btnPrintaj.PerformClick()
+            Assert.False(f.xTC.Visible)
+            Assert.Equal(1, f.GView.RowCount)
+            Assert.Equal("Firma d.o.o.", Convert.ToString(f.GView.GetRowCellValue(0, "01A")))
+        End Using
+    End Sub
+
+End Class
