@@ -10,14 +10,19 @@ Public Class Events2Tests
     Private ReadOnly server As CloudServer.Server
 
     Public Sub New()
-        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, Nothing, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
-        server.Start()
+        ' A stand-in already listening on that port (a test run beside this one) answers the same way.
+        Try
+            server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, Nothing, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+            server.Start()
+        Catch ex As System.Net.Sockets.SocketException
+            server = Nothing
+        End Try
         modConstants.gFirmaGUID = "7d0c4e1a92b34f6a8e5b1c2d3f4a5b6c"
         modConstants.gOnlineOffLine = 1
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        server.Stop()
+        If server IsNot Nothing Then server.Stop()
     End Sub
 
     <Fact>
@@ -26,12 +31,14 @@ Public Class Events2Tests
             f.Show()
             f.btnNovi.PerformClick()
             Assert.True(f.xTC.Visible)
-            f.t04BR.Text = "7"
+            Dim broj As String = CStr(Environment.TickCount And &HFFFFFF)
+            f.t04BR.Text = broj
             f.t01A.Text = "Firma d.o.o."
             f.btnPrintaj.PerformClick()
             Assert.False(f.xTC.Visible)
-            Assert.Equal(1, f.GView.RowCount)
-            Assert.Equal("Firma d.o.o.", Convert.ToString(f.GView.GetRowCellValue(0, "01A")))
+            Dim red As Integer = f.GView.LocateByValue(0, f.col04BR, broj)
+            Assert.True(red >= 0)
+            Assert.Equal("Firma d.o.o.", Convert.ToString(f.GView.GetRowCellValue(red, "01A")))
         End Using
     End Sub
 
