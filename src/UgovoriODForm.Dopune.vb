@@ -211,4 +211,13 @@ Partial Public Class UgovoriODForm
                                                                  End Function, "UgovoriODForm-Brisi") Then PopulateGrid(cboGodinaOd.SelectedIndex + 2010)
     End Sub
 
+    ''' <summary>The RS specification DL2 or DL3 of the selected contracts, for the month of the focused contract.</summary>
+    Private Sub btnPrintDL_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPrintDL2.ItemClick, btnPrintDL3.ItemClick
+        Dim niz As String = SelektovaniUgovori()
+        If niz = "" OrElse GView.FocusedRowHandle < 0 Then Return
+        Dim datum As Date = CDate(GView.GetFocusedRowCellValue(colUG_DATUM))
+        Dim pt As New DevExpress.XtraReports.UI.ReportPrintTool(New PLSpecifikacijaRSReport(If(e.Item Is btnPrintDL2, "DL2", "DL3"), 0, CShort(datum.Month), CShort(datum.Year), 1S, niz))
+        pt.ShowRibbonPreview()
+    End Sub
+
 End Class
