@@ -113,13 +113,8 @@ Partial Public Class Obrazac1450Form
 
     Private Sub btnIzlaz_Click(sender As Object, e As EventArgs) Handles btnIzlaz.Click
         ' In the editor this cancels the entry and returns to the list instead of closing the form.
-        If isLockedWindow Then
-            Sviraj("OTKAZ")
-            LockBasicWindow(False)
-            Return
-        End If
-        Sviraj("IZLAZ")
-        Me.Close()
+        Sviraj(If(isLockedWindow, "OTKAZ", "IZLAZ"))
+        If isLockedWindow Then LockBasicWindow(False) Else Me.Close()
     End Sub
 
     Private Sub GView_KeyDown(sender As Object, e As KeyEventArgs) Handles GView.KeyDown
