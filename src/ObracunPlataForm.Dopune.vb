@@ -225,4 +225,20 @@ Partial Public Class ObracunPlataForm
         meni.Show(hi.HitPoint)
     End Sub
 
+    ''' <summary>
+    ''' Imports the chosen XML file into the lines of the focused payroll (SolreRel ImportXML; "sa
+    ''' brisanjem" deletes its lines first) and shows the lines again.
+    ''' </summary>
+    Private Sub btnSnimiImportXML_Click(sender As Object, e As EventArgs) Handles btnSnimiImportXML.Click
+        If GVObracuni.FocusedRowHandle < 0 OrElse Not IO.File.Exists(txtImportXML.Text) Then Return
+        Dim ds As New DataSet
+        ds.ReadXml(txtImportXML.Text)
+        Dim zag As Integer = FokusiraniZagID()
+        _saBrisanjem = CBool(rgIzborImportXML.EditValue)
+        If Not Servis(Function(ws) ws.ImportXML(gFirmaGUID, zag, ds, _saBrisanjem), "ObracunPlataForm-ImportXML") Then Return
+        Sviraj("STAVKA")
+        PopulateGridStavke(zag)
+        LockSERVISWindow(0)
+    End Sub
+
 End Class
