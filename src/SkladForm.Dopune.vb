@@ -37,4 +37,14 @@ Partial Public Class SkladForm
         Me.Close()
     End Sub
 
+    ''' <summary>
+    ''' The warehouses of the kind the menu chose, active or not (this is where they are defined),
+    ''' and the lookups the editor needs (PopulateComboBoxova).
+    ''' </summary>
+    Private Sub SkladForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        GControl.DataSource = classSklad.PopulateGridSklad(False, CByte(VrstaSkladista))
+        PopulateComboBoxova()
+        isLoading = False
+    End Sub
+
 End Class
