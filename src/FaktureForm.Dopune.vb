@@ -451,4 +451,307 @@ Partial Public Class FaktureForm
         Return DBNull.Value
     End Function
 
+#Region "Unos zaglavlja i stavki"
+    ''' <summary>
+    ''' 0 shows the document list, 1 the header panel and 2 the line panel; CancelButton follows the
+    ''' open panel so that Escape cancels it, as on FUFaktureForm.
+    ''' </summary>
+    Private Sub LockBasicWindow(ByVal iNacin As Short)
+        pnlZag.Visible = (iNacin = 1)
+        pnlSta.Visible = (iNacin = 2)
+        SCC.Enabled = (iNacin = 0)
+        Select Case iNacin
+            Case 0
+                Me.Text = NaslovForme
+                Me.CancelButton = btnIzlaz
+            Case 1
+                pnlZag.BringToFront()
+                Me.CancelButton = btnOtkaziZag
+            Case 2
+                Me.Text = NaslovForme & " (" & GVZag.GetFocusedRowCellValue(colRMZ_DOK) & ")"
+                pnlSta.BringToFront()
+                Me.CancelButton = btnOtkaziSta
+        End Select
+    End Sub
+
+    ''' <summary>Empties the header editors that LoadZaglavlje fills.</summary>
+    Private Sub ClearZaglavlje()
+        For Each t As Control In New Control() {txtBroj, txtObrJed, lbnObrJed, txtNapomena, txtKupac, lbnKupac, txtKontoPar, lbnKontoPar, txtPrimalac, txtPrimalacOpis,
+                                                 txtDpoDani, txtOtpremnica, txtBF, txtRF, txtOznaka, txtBrojIsporuke, txtVozac, lbnVozac, txtNarudzba}
+            t.Text = String.Empty
+        Next
+        deDatum.EditValue = Nothing
+        deDPO.EditValue = Nothing
+        deDatumOtpreme.EditValue = Nothing
+        deDatumNarudzbe.EditValue = Nothing
+        ComboVrstaFakture.SelectedIndex = 0
+        ceStatVrijednostIzvoza.EditValue = FMDec(0D, 2)
+        LookUpValuta.EditValue = GetFirma.DomVal
+        GLETenderi.EditValue = Nothing
+    End Sub
+
+    ''' <summary>Empties the line editors that LoadStavku fills.</summary>
+    Private Sub ClearStavke()
+        txtSifra.EditValue = String.Empty
+        For Each t As Control In New Control() {lbnNaziv, lbnKataloski, lbnPakovanje, lbnGrupa, lbnLokacija, lblRMS_ID}
+            t.Text = String.Empty
+        Next
+        For Each c As Object In New Object() {ceKolicina, ceNC, ceMarza, ceMarzaPos, ceVPC, ceMPC, ceVPCPopust, ceMPCPopust,
+                                               ceMarzaPosPopust, cePopustPos, cePopust, ceIznos, ceIznosBez, txtPorez, cePOSUdioZavoda}
+            c.EditValue = 0D
+        Next
+        LookUpTarifa.EditValue = Nothing
+        txtPopustOpis.EditValue = String.Empty
+        txtPopustOpis.Tag = String.Empty
+        txtPopustRacunica.EditValue = String.Empty
+        txtPopustRacunica.Tag = String.Empty
+        txtSerBr.EditValue = String.Empty
+        txtGarancija.EditValue = String.Empty
+        txtDodatniOpis.EditValue = String.Empty
+        myBarKodMultiplikator = 1
+        myBarKodPopust = 0
+    End Sub
+
+    ''' <summary>A new invoice of the chosen warehouse under a temporary id and the next free number; SnimiZaglavlje saves it.</summary>
+    Private Sub NovoZaglavlje()
+        If Not btnNovoZaglavlje.Enabled Then Exit Sub
+        If trenutnoPravo < 2 Then
+            WarningMessage(LR(2179)) 'Nemate pravo kreiranja nove fakture
+            Exit Sub
+        End If
+        If _Konto = 0 Or _Konto = -1 Then Exit Sub
+        ClearZaglavlje()
+        isNew = True
+        clZag = New classRMZag
+        zagid = NewInt()
+        deDatum.EditValue = FMDT(Now(), Microsoft.VisualBasic.DateFormat.ShortDate)
+        txtBroj.Text = clZag.DajMiNoviBrojFakture(_Konto, Year(Now()), vrstaDokumenta, False, "")
+        myFazRowIndex = 0
+        GVZag.ClearColumnsFilter()
+        LockBasicWindow(1)
+        txtBroj.Focus()
+    End Sub
+
+    ''' <summary>Opens the focused invoice's header for changes.</summary>
+    Private Sub IzmjeniZaglavlje()
+        If Not btnIzmjeniZaglavlje.Enabled Then Exit Sub
+        If trenutnoPravo < 2 Then
+            WarningMessage(LR(2169)) 'Nemate pravo izmjene starih faktura
+            Exit Sub
+        End If
+        If GVZag.FocusedRowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle Or GVZag.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle Then Exit Sub
+        SetHourGlass(True)
+        ClearZaglavlje()
+        LoadZaglavlje()
+        isNew = False
+        LockBasicWindow(1)
+        txtBroj.Focus()
+        SetHourGlass(False)
+    End Sub
+
+    ''' <summary>
+    ''' Starts a new line of the focused invoice under a temporary id. From the button
+    ''' (pritisnutoJeDugme) the line panel opens; after a saved line it stays open for the next one.
+    ''' </summary>
+    Private Sub NovaStavka(ByVal pritisnutoJeDugme As Boolean)
+        If pritisnutoJeDugme AndAlso Not btnNovaStavka.Enabled Then Exit Sub
+        If trenutnoPravo < 2 Then
+            WarningMessage(LR(2180, -1))
+            Exit Sub
+        End If
+        If GVZag.FocusedRowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle Or GVZag.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle Then Exit Sub
+        zagid = GVZag.GetFocusedRowCellValue(colRMZ_ID)
+        ClearStavke()
+        If pritisnutoJeDugme Then
+            GVSta.ClearColumnsFilter()
+            LockBasicWindow(2)
+            myFasRowIndex = 0
+        End If
+        isNew = True
+        clSta = New classRMSta
+        staid = NewInt()
+        txtSifra.Focus()
+    End Sub
+
+    ''' <summary>Loads the focused line into the editors; from the button the line panel opens for changes.</summary>
+    Private Sub IzmjeniStavku(ByVal pritisnutoJeDugme As Boolean)
+        If pritisnutoJeDugme AndAlso Not btnIzmjeniStavku.Enabled Then Exit Sub
+        If trenutnoPravo < 2 Then
+            WarningMessage(LR(2180, -1))
+            Exit Sub
+        End If
+        If GVZag.FocusedRowHandle < 0 OrElse GVSta.FocusedRowHandle < 0 Then Exit Sub
+        zagid = GVZag.GetFocusedRowCellValue(colRMZ_ID)
+        ClearStavke()
+        LoadStavku()
+        PostaviStvariZaArtikal(txtSifra.EditValue, False)
+        isNew = False
+        If pritisnutoJeDugme Then
+            myFasRowIndex = GVSta.FocusedRowHandle
+            LockBasicWindow(2)
+        End If
+        txtSifra.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' Saves the line (SnimiStavku) and puts it into both line grids: a new line is added under its
+    ''' temporary id, which SnimiStaEnd replaces. Zatvori closes the panel; otherwise a new line
+    ''' follows a new one.
+    ''' </summary>
+    Private Sub SnimiStavkuIUpisi(ByVal Zatvori As Boolean)
+        If Not SnimiStavku() Then Exit Sub
+        Sviraj("STAVKA")
+        If isNew Then
+            If GCSta.DataSource Is Nothing Then
+                If dtSta Is Nothing OrElse dtSta.Columns.Count = 0 Then dtSta = classRMOffLine.cachoRM.Tables("tblRMSta").Clone
+                GCSta.DataSource = dtSta
+                GCSta2.DataSource = dtSta
+            End If
+            dtSta.Rows.Add(clSta.DodajDataRow(clSta, dtSta.NewRow))
+            GCSta.RefreshDataSource()
+            GCSta2.RefreshDataSource()
+            GVSta.FocusedRowHandle = GVSta.LocateByValue(0, colRMS_ID, staid)
+        Else
+            clSta.IzmjeniDataRow(clSta, GVSta.GetDataRow(myFasRowIndex))
+            GCSta2.RefreshDataSource()
+        End If
+        ButtonsEnabled("SnimiStavkuIUpisi")
+        RuningTotalFakture(True)
+        If isNew And Not Zatvori Then
+            NovaStavka(False)
+        Else
+            LockBasicWindow(0)
+        End If
+    End Sub
+
+    ''' <summary>The column menu on a right click of a grid's column header.</summary>
+    Private Sub PokaziMenuKolona(ByVal view As DevExpress.XtraGrid.Views.Grid.GridView, ByVal e As MouseEventArgs)
+        If e.Button <> MouseButtons.Right Then Exit Sub
+        Dim hi As DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitInfo = view.CalcHitInfo(New Point(e.X, e.Y))
+        If hi.HitTest <> DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitTest.Column Then Exit Sub
+        Dim menu As New GridViewGoreLijevoMenu(view)
+        menu.Init(hi)
+        menu.Show(hi.HitPoint)
+    End Sub
+
+    ''' <summary>True when a double click fell on a data row of the view.</summary>
+    Private Shared Function KliknutRed(ByVal view As DevExpress.XtraGrid.Views.Grid.GridView, ByVal grid As Control) As Boolean
+        Dim info As DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitInfo = view.CalcHitInfo(grid.PointToClient(Control.MousePosition))
+        Return info.RowHandle >= 0 AndAlso view.GetDataRow(info.RowHandle) IsNot Nothing
+    End Function
+#End Region
+
+#Region "Handlers"
+    Private Sub btnNovoZaglavlje_Click(sender As Object, e As EventArgs) Handles btnNovoZaglavlje.Click, Cm_NovaFaktura.Click
+        NovoZaglavlje()
+    End Sub
+
+    Private Sub btnIzmjeniZaglavlje_Click(sender As Object, e As EventArgs) Handles btnIzmjeniZaglavlje.Click
+        IzmjeniZaglavlje()
+    End Sub
+
+    Private Sub btnSnimiZag_Click(sender As Object, e As EventArgs) Handles btnSnimiZag.Click
+        If SnimiZaglavlje() Then
+            Sviraj("STAVKA")
+            ButtonsEnabled("btnSnimiZag")
+            LockBasicWindow(0)
+            If isNew Then btnNovaStavka.Focus()
+        End If
+    End Sub
+
+    Private Sub btnOtkaziZag_Click(sender As Object, e As EventArgs) Handles btnOtkaziZag.Click
+        LockBasicWindow(0)
+        Sviraj("OTKAZ")
+    End Sub
+
+    Private Sub btnNovaStavka_Click(sender As Object, e As EventArgs) Handles btnNovaStavka.Click
+        NovaStavka(True)
+    End Sub
+
+    Private Sub btnIzmjeniStavku_Click(sender As Object, e As EventArgs) Handles btnIzmjeniStavku.Click
+        IzmjeniStavku(True)
+    End Sub
+
+    Private Sub btnSnimiSta_Click(sender As Object, e As EventArgs) Handles btnSnimiSta.Click
+        SnimiStavkuIUpisi(False)
+    End Sub
+
+    Private Sub btnSnimiStaZatvori_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSnimiStaZatvori.ItemClick
+        SnimiStavkuIUpisi(True)
+    End Sub
+
+    Private Sub btnOtkaziSta_Click(sender As Object, e As EventArgs) Handles btnOtkaziSta.Click
+        ClearStavke()
+        LockBasicWindow(0)
+        Sviraj("OTKAZ")
+    End Sub
+
+    Private Sub GCZag_DoubleClick(sender As Object, e As EventArgs) Handles GCZag.DoubleClick
+        If KliknutRed(GVZag, GCZag) Then IzmjeniZaglavlje()
+    End Sub
+
+    Private Sub GCSta_DoubleClick(sender As Object, e As EventArgs) Handles GCSta.DoubleClick
+        If KliknutRed(GVSta, GCSta) Then IzmjeniStavku(True)
+    End Sub
+
+    Private Sub GVZag_KeyDown(sender As Object, e As KeyEventArgs) Handles GVZag.KeyDown
+        If e.KeyCode = Keys.Enter Then IzmjeniZaglavlje()
+    End Sub
+
+    Private Sub GVSta_KeyDown(sender As Object, e As KeyEventArgs) Handles GVSta.KeyDown
+        If e.KeyCode = Keys.Enter Then IzmjeniStavku(True)
+    End Sub
+
+    Private Sub GVZagGVSta_MouseDown(sender As Object, e As MouseEventArgs) Handles GVZag.MouseDown, GVSta.MouseDown
+        PokaziMenuKolona(CType(sender, DevExpress.XtraGrid.Views.Grid.GridView), e)
+    End Sub
+
+    Private Sub TLV_FocusedNodeChanged(sender As Object, e As DevExpress.XtraTreeList.FocusedNodeChangedEventArgs) Handles TLV.FocusedNodeChanged
+        ' PopulateGridZagPrekoKlaseCallBack clears isLoading once the headers are back.
+        If isLoading OrElse TLV.FocusedNode Is Nothing Then Exit Sub
+        _Konto = CShort(TLV.FocusedNode.GetDisplayText(tlvSKL_ID))
+        PostaviPravo(_Konto)
+        PopulateGridZagPrekoKlase()
+    End Sub
+
+    ''' <summary>The complaint reference (RF) belongs only to a complaint invoice.</summary>
+    Private Sub ComboVrstaFakture_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboVrstaFakture.SelectedIndexChanged
+        Dim reklamirana As Boolean = (ComboVrstaFakture.SelectedIndex = VrsteFaktureIndex.ReklamiranaFaktura)
+        lblRF.Visible = reklamirana
+        txtRF.Visible = reklamirana
+    End Sub
+
+    Private Sub btnServisPredracuni_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnServisPredracuni.ItemClick
+        Servisi(0)
+    End Sub
+
+    Private Sub btnNovaFakturaIzPomocnih_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnNovaFakturaIzPomocnih.ItemClick
+        Servisi(20)
+    End Sub
+
+    Private Sub btnServisKreiranjeStavkeIzPomDok_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnServisKreiranjeStavkeIzPomDok.ItemClick
+        Servisi(21)
+    End Sub
+
+    Private Sub btnServisKreiranjeStornoFakture_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnServisKreiranjeStornoFakture.ItemClick
+        KreirajKopijuDokumenta(True)
+    End Sub
+
+    ''' <summary>Prints every invoice of the grid at once, through FaktureZbirnoPrintForm as POSForm does.</summary>
+    Private Sub btnZbirnoPrintanje_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnZbirnoPrintanje.ItemClick
+        If gOnlineOffLine <> 1 Then
+            OpcijaNijeDostupnaUOffLine()
+            Exit Sub
+        End If
+        Dim DTKnjizenja As DataTable = PripremiDTZbirnoPrintanje()
+        If DTKnjizenja.Rows.Count = 0 Then Exit Sub
+        Using frmFaktureZbirno As New FaktureZbirnoPrintForm
+            frmFaktureZbirno.myKonto = _Konto
+            frmFaktureZbirno.myPosiljalac = "Fakture"
+            frmFaktureZbirno.DTKnjizenja = DTKnjizenja
+            frmFaktureZbirno.ShowDialog(Me)
+        End Using
+    End Sub
+#End Region
+
 End Class
