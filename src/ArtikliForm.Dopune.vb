@@ -322,4 +322,59 @@ Partial Public Class ArtikliForm
         SetHourGlass(False)
     End Sub
 
+#Region "Handlers"
+    ''' <summary>A new article may not take a code another article already has.</summary>
+    Private Sub txtSifra_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles txtSifra.Validating
+        If Not isNew OrElse txtSifra.Text.Trim = "" Then Exit Sub
+        If classArtikal.cacheArtikli IsNot Nothing AndAlso classArtikal.cacheArtikli.Rows.Contains(txtSifra.Text.Trim) Then
+            WarningMessage(LR(173, -1))
+            e.Cancel = True
+        End If
+    End Sub
+
+    ''' <summary>The file for the GS (lblCodeImport "0") or DBF ("1") import.</summary>
+    Private Sub btnBrowse_Click(sender As Object, e As EventArgs) Handles btnBrowse.Click
+        Using ofd As New OpenFileDialog With {.Multiselect = False, .Title = "Import"}
+            If lblCodeImport.Text = "1" Then ofd.Filter = "DBF Files (*.dbf)|*.dbf"
+            If ofd.ShowDialog(Me) = DialogResult.OK Then txtDatoteka.Text = ofd.FileName
+        End Using
+    End Sub
+
+    Private Sub btnOtkazImport_Click(sender As Object, e As EventArgs) Handles btnOtkazImport.Click
+        gcImport.Visible = False
+        txtDatoteka.Text = String.Empty
+    End Sub
+
+    ''' <summary>Attaches a document to the article (folder Artikli, named by the article's PLU, which Artilkli_Doc_PopulateDG lists by).</summary>
+    Private Sub cmd_New_Click(sender As Object, e As EventArgs) Handles cmd_New.Click
+        If txtSifra.Text = "" Then Exit Sub
+        Dim rez As String = classDocumentManager.Browse(100, New classArtikal(txtSifra.Text).PLU_Kase, txtSifra.Text & " - " & txtNaziv.Text)
+        If Not String.IsNullOrWhiteSpace(rez) AndAlso Not rez.StartsWith("ERROR:") Then Artilkli_Doc_PopulateDG(False)
+    End Sub
+
+    Private Sub cmd_View_Click(sender As Object, e As EventArgs) Handles cmd_View.Click
+        Dim naziv As String = NullToPrazno(GVDocs.GetFocusedRowCellValue(cpd_NAZIV))
+        If naziv <> "" Then classDocumentManager.Open("Artikli/" & naziv)
+    End Sub
+
+    Private Sub cmd_Delete_Click(sender As Object, e As EventArgs) Handles cmd_Delete.Click
+        Dim naziv As String = NullToPrazno(GVDocs.GetFocusedRowCellValue(cpd_NAZIV))
+        If naziv = "" Then Exit Sub
+        If String.IsNullOrWhiteSpace(classDocumentManager.DeleteDocument("Artikli", naziv)) Then Artilkli_Doc_PopulateDG(False)
+    End Sub
+
+    Private Sub GVDocs_KeyDown(sender As Object, e As KeyEventArgs) Handles GVDocs.KeyDown
+        Select Case e.KeyCode
+            Case Keys.Enter
+                cmd_View_Click(sender, e)
+            Case Keys.Delete
+                cmd_Delete_Click(sender, e)
+        End Select
+    End Sub
+
+    Private Sub GVDocs_RowClick(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowClickEventArgs) Handles GVDocs.RowClick
+        If e.Button = MouseButtons.Left AndAlso e.Clicks >= 2 AndAlso e.RowHandle >= 0 Then cmd_View_Click(sender, e)
+    End Sub
+#End Region
+
 End Class
