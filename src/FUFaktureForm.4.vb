@@ -438,7 +438,7 @@ Partial Public Class FUFaktureForm
         SaveUserSettings()
     End Sub
 
-    Private Sub btnSnimiSta_Click(sender As Object, e As EventArgs) Handles btnSnimiSta.Click
+    Private Sub btnSnimiSta_Click(sender As Object, e As EventArgs) Handles btnSnimiSta.Click, btnSnimiStaZatvori.ItemClick
         ' The edit panel is unlocked only after a successful save, so a failed save keeps the
         ' entered values open for correction.
         If SnimiStavku() Then

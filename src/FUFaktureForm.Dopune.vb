@@ -74,4 +74,21 @@ Partial Public Class FUFaktureForm
         If ZavrsiSnimanjeReda(GVZag, colID, OldID, newID, sMessage) Then btnNovaStavka.Enabled = True
     End Sub
 
+#Region "Handlers"
+    ''' <summary>The lines of the focused invoice, as FaktureForm shows them.</summary>
+    Private Sub GVZag_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GVZag.FocusedRowChanged
+        If isLoading Then Exit Sub
+        If GVZag.FocusedRowHandle >= 0 Then
+            PopulateGridStavke(GVZag.GetFocusedRowCellValue(colID))
+        Else
+            GCSta.DataSource = Nothing
+        End If
+        ButtonsEnabled()
+    End Sub
+
+    Private Sub GVZagGVSta_MouseDown(sender As Object, e As MouseEventArgs) Handles GVZag.MouseDown, GVSta.MouseDown
+        FaktureForm.PokaziMenuKolona(CType(sender, DevExpress.XtraGrid.Views.Grid.GridView), e)
+    End Sub
+#End Region
+
 End Class

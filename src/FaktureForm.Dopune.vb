@@ -624,8 +624,8 @@ Partial Public Class FaktureForm
         End If
     End Sub
 
-    ''' <summary>The column menu on a right click of a grid's column header.</summary>
-    Private Sub PokaziMenuKolona(ByVal view As DevExpress.XtraGrid.Views.Grid.GridView, ByVal e As MouseEventArgs)
+    ''' <summary>The column menu on a right click of a grid's column header (FUFaktureForm and FaktureSchedule use it too).</summary>
+    Friend Shared Sub PokaziMenuKolona(ByVal view As DevExpress.XtraGrid.Views.Grid.GridView, ByVal e As MouseEventArgs)
         If e.Button <> MouseButtons.Right Then Exit Sub
         Dim hi As DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitInfo = view.CalcHitInfo(New Point(e.X, e.Y))
         If hi.HitTest <> DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitTest.Column Then Exit Sub
@@ -635,7 +635,7 @@ Partial Public Class FaktureForm
     End Sub
 
     ''' <summary>True when a double click fell on a data row of the view.</summary>
-    Private Shared Function KliknutRed(ByVal view As DevExpress.XtraGrid.Views.Grid.GridView, ByVal grid As Control) As Boolean
+    Friend Shared Function KliknutRed(ByVal view As DevExpress.XtraGrid.Views.Grid.GridView, ByVal grid As Control) As Boolean
         Dim info As DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitInfo = view.CalcHitInfo(grid.PointToClient(Control.MousePosition))
         Return info.RowHandle >= 0 AndAlso view.GetDataRow(info.RowHandle) IsNot Nothing
     End Function

@@ -50,4 +50,18 @@ Partial Public Class FaktureSchedule
         Me.Text = NaslovForme
     End Sub
 
+#Region "Handlers"
+    ''' <summary>The templates of the warehouse chosen in the tree, with that warehouse's rights.</summary>
+    Private Sub TLV_FocusedNodeChanged(sender As Object, e As DevExpress.XtraTreeList.FocusedNodeChangedEventArgs) Handles TLV.FocusedNodeChanged
+        If isLoading OrElse TLV.FocusedNode Is Nothing Then Exit Sub
+        _Konto = CShort(TLV.FocusedNode.GetDisplayText(tlvSKL_ID))
+        PostaviPravo(_Konto)
+        PopulateGridZagPrekoKlase()
+    End Sub
+
+    Private Sub GVZagGVSta_MouseDown(sender As Object, e As MouseEventArgs) Handles GVZag.MouseDown, GVSta.MouseDown
+        FaktureForm.PokaziMenuKolona(CType(sender, DevExpress.XtraGrid.Views.Grid.GridView), e)
+    End Sub
+#End Region
+
 End Class

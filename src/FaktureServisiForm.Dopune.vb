@@ -100,4 +100,11 @@ Partial Public Class FaktureServisiForm
         If dt IsNot Nothing Then GControl.DataSource = dt
     End Sub
 
+#Region "Handlers"
+    ''' <summary>Only adding to an existing invoice (the first choice) needs that invoice chosen.</summary>
+    Private Sub rgVrstaFakture_SelectedIndexChanged(sender As Object, e As EventArgs) Handles rgVrstaFakture.SelectedIndexChanged
+        LookUFakture.Enabled = (rgVrstaFakture.SelectedIndex = 0)
+    End Sub
+#End Region
+
 End Class

@@ -202,4 +202,51 @@ Partial Public Class NarudzbeDobavForm
         Return gYesNo <> 0
     End Function
 
+#Region "Handlers"
+    ''' <summary>The supplier chosen from the partner list.</summary>
+    Private Sub lblDobavljac_Click(sender As Object, e As EventArgs) Handles lblDobavljac.Click
+        Using fPar As New PartneriForm(1)
+            fPar.SetPartnerCallBack = New SetPartnerDelegat(AddressOf DobavljacCallback)
+            fPar.ShowDialog(Me)
+        End Using
+    End Sub
+
+    ''' <summary>The suppliers' price list narrowed to the chosen supplier ("%", all of them, when none is chosen).</summary>
+    Private Sub txtDobavljac_Validated(sender As Object, e As EventArgs) Handles txtDobavljac.Validated
+        PopulateGridCjenovnikaDobavljaca(If(txtDobavljac.Text = "", "%", txtDobavljac.Text))
+    End Sub
+
+    ''' <summary>
+    ''' Looks the code up in the warehouse's price list and shows the article's name; an unknown code
+    ''' opens the price list at it, and cancelling there keeps focus here.
+    ''' </summary>
+    Private Sub txtSifra_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles txtSifra.Validating
+        If txtSifra.Text = "" OrElse txtSifra.Text = myOldSifra Then Exit Sub
+        myArtikalStruktura = classCjenovnik.GetArtikalNameEx(txtSifra.Text, _Konto, True)
+        If Not String.IsNullOrWhiteSpace(myArtikalStruktura.NazivZaLablu) Then
+            lbnSifra.Text = myArtikalStruktura.NazivZaLablu
+            Exit Sub
+        End If
+        Using mCjen As New CjenovnikForm With {.FilterSkladista = _Konto, .PosiljalacVrijednost = txtSifra.Text}
+            mCjen.SetArtikalPuniCallBack = AddressOf ArtikalPuniCallBack
+            If mCjen.ShowDialog(Me) <> DialogResult.OK Then
+                txtSifra.Text = String.Empty
+                lbnSifra.Text = String.Empty
+                e.Cancel = True
+            End If
+        End Using
+    End Sub
+
+    Private Sub ArtikalPuniCallBack(ByVal Sifra As String, ByVal KatBr As String, ByVal Naziv As String, ByVal JM As String, ByVal Vrsta As Short, ByVal NazivZaLablu As String, ByVal LokacijaOpis As String)
+        txtSifra.Text = Sifra
+        myArtikalStruktura = classCjenovnik.GetArtikalNameEx(Sifra, _Konto, True)
+        lbnSifra.Text = NazivZaLablu
+    End Sub
+
+    ''' <summary>A new line, or a changed code, takes the article's prices.</summary>
+    Private Sub txtSifra_Validated(sender As Object, e As EventArgs) Handles txtSifra.Validated
+        If txtSifra.Text <> "" Then PostaviStvariZaArtikal(txtSifra.Text, isNew OrElse txtSifra.Text <> myOldSifra)
+    End Sub
+#End Region
+
 End Class

@@ -28,4 +28,24 @@ Partial Public Class NarudzbeDobavZbirna
         comboOpcije.Properties.Items.Add(New DevExpress.XtraEditors.Controls.ImageComboBoxItem(LR(62, -1), 1, 4))
     End Sub
 
+#Region "Handlers"
+    ''' <summary>
+    ''' The option box: LR(61) keeps the grid's layout for the next opening (LoadUserSettings reads
+    ''' it), LR(62) drops it so the designer's layout comes back; the choice is then cleared so it
+    ''' can be made again.
+    ''' </summary>
+    Private Sub comboOpcije_SelectedIndexChanged(sender As Object, e As EventArgs) Handles comboOpcije.SelectedIndexChanged
+        If isLoading Then Exit Sub
+        Select Case comboOpcije.SelectedIndex
+            Case 0
+                GVSta.SaveLayoutToXml(putDoXML)
+            Case 1
+                If File.Exists(putDoXML) Then File.Delete(putDoXML)
+        End Select
+        isLoading = True
+        comboOpcije.SelectedIndex = -1
+        isLoading = False
+    End Sub
+#End Region
+
 End Class

@@ -627,4 +627,70 @@ Partial Public Class POSForm
 
 #End Region
 
+#Region "Handlers"
+    ''' <summary>
+    ''' Looks the code (or bar code) up in the till's store, as the pump lines do: an unknown code
+    ''' gives the till's notice or opens the article list at the nearest code; an article without
+    ''' cost or retail price cannot be sold; a found one shows its name and, when the till checks
+    ''' stock per line, starts the stock look-up that txtSifra_Validated waits for.
+    ''' </summary>
+    Private Sub txtSifra_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles txtSifra.Validating
+        Dim Sifra As String = txtSifra.Text.Trim
+        If Sifra = "" Then Exit Sub
+        myArtikalStruktura = classCjenovnik.GetArtikalNameEx(Sifra, GetKasa.Skladiste, True)
+        If String.IsNullOrWhiteSpace(myArtikalStruktura.NazivZaLablu) Then
+            txtSifra.Text = String.Empty
+            If GetKasa.ObavjestKadNemaArtikla Then
+                Using frmNema As New NemaArtiklaFrm
+                    frmNema.ShowDialog(Me)
+                End Using
+            Else
+                PodesiSortGVArtikala(Sifra)
+                If ArtikliDokPanel.Visibility = DevExpress.XtraBars.Docking.DockVisibility.AutoHide Then ArtikliDokPanel.ShowSliding()
+                GCArtikli.Focus()
+            End If
+        ElseIf myArtikalStruktura.Vrsta <> "347" AndAlso (myArtikalStruktura.NC = 0D Or myArtikalStruktura.MPC = 0D) Then
+            WarningMessage("Artikal nema zadanu NC ili MPC. Prodaja nije moguća.")
+            txtSifra.Text = String.Empty
+        Else
+            lbnSifra.Text = myArtikalStruktura.NazivZaLablu
+            myBarKodMultiplikator = CInt(myArtikalStruktura.Multiplikator)
+            myBarKodPopust = myArtikalStruktura.PopustBarKoda
+            If GetKasa.NakonPrintanjaOcistiStavke Then
+                bDonioRasolozivost = False
+                PrikazRaspoloziveKolicine(myArtikalStruktura.Sifra)
+            End If
+        End If
+    End Sub
+
+    ''' <summary>The article focused in the list goes onto the receipt with the entered quantity.</summary>
+    Private Sub DodajIzListeArtikala()
+        If gvArtikli.FocusedRowHandle < 0 Then Exit Sub
+        Dim Sifra As String = NullToPrazno(gvArtikli.GetFocusedRowCellValue(colSKC_SIFRA2))
+        If Sifra = "" Then Exit Sub
+        ArtikalPuniCallBack(Sifra, "", "", "", 0, "", "")
+        DodajStavku(False, 0)
+    End Sub
+
+    Private Sub GCArtikli_DoubleClick(sender As Object, e As EventArgs) Handles GCArtikli.DoubleClick
+        DodajIzListeArtikala()
+    End Sub
+
+    Private Sub gvArtikli_KeyDown(sender As Object, e As KeyEventArgs) Handles gvArtikli.KeyDown
+        If e.KeyCode = Keys.Enter Then DodajIzListeArtikala()
+    End Sub
+
+    Private Sub gView_KeyDown(sender As Object, e As KeyEventArgs) Handles gView.KeyDown
+        If e.KeyCode = Keys.Enter Then IzmjeniProc()
+    End Sub
+
+    ''' <summary>The buyer's card, for users who may see the ledger (as on FaktureForm).</summary>
+    Private Sub lbnKupac_Click(sender As Object, e As EventArgs) Handles lbnKupac.Click
+        If GetUser.UserRights(gFirmaGUID).GK < 1 OrElse txtKupac.Text = "" Then Exit Sub
+        Using cform As New PartnerInfoForm With {.myPosiljalac = KarticePosiljalac.KarticaKupca, .myPartner = txtKupac.Text}
+            cform.ShowDialog(Me)
+        End Using
+    End Sub
+#End Region
+
 End Class

@@ -302,4 +302,34 @@ Partial Public Class RMNarudzbeKupacaForm
         If Not String.IsNullOrEmpty(sMsg) Then MyNotePad(sMsg)
     End Sub
 
+#Region "Handlers"
+    ''' <summary>
+    ''' Lines of the focused order from an Excel sheet (columns Sifra and Kol, optionally Cijena and
+    ''' DODOPIS), read by RMUpitnaImportExcel and added by NarudzbeKupacaImportExcel on a background
+    ''' thread that reports through ExcelProgesCallback.
+    ''' </summary>
+    Private Sub btnImportExcel_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnImportExcel.ItemClick
+        If gOnlineOffLine <> 1 Then
+            OpcijaNijeDostupnaUOffLine()
+            Exit Sub
+        End If
+        If GVZag.FocusedRowHandle < 0 Then Exit Sub
+        Using frmImport As New RMUpitnaImportExcel With {.mySkladiste = _Konto, .myVS = _vrstaSkladista, .myZagID = GVZag.GetFocusedRowCellValue(colRMZ_ID),
+                                                         .myKonvencija = "Kolone: Sifra, Kol    (Opcija: Cijena, DODOPIS)"}
+            frmImport.CallBackExcel = AddressOf ImportExcelCallBack
+            frmImport.ShowDialog(Me)
+        End Using
+    End Sub
+
+    Private Sub ImportExcelCallBack(ByVal DT As DataTable, ByVal Nacin As String)
+        If DT Is Nothing OrElse DT.Rows.Count = 0 Then Exit Sub
+        Dim uZagID As Integer = CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID))
+        Dim datum As Date = CDate(GVZag.GetFocusedRowCellValue(colRMZ_DATDOK))
+        Dim partner As String = NullToPrazno(GVZag.GetFocusedRowCellValue(colRMZ_PARTNER))
+        Dim uvoz As New NarudzbeKupacaImportExcel(Me)
+        Dim t As New Threading.Thread(Sub() uvoz.ImportExcelPodataka(uZagID, DT, _Konto, DT.Columns.Contains("Cijena"), DT.Columns.Contains("DODOPIS"), _vrstaSkladista, datum, partner)) With {.IsBackground = True, .Name = "ImportExcelNarudzbe"}
+        t.Start()
+    End Sub
+#End Region
+
 End Class
