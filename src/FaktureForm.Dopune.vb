@@ -752,6 +752,17 @@ Partial Public Class FaktureForm
             frmFaktureZbirno.ShowDialog(Me)
         End Using
     End Sub
+
+    ''' <summary>The header list as it is shown, previewed through PrintableComponentLink1 (its header is drawn by PrintableComponentLink1_CreateReportHeaderArea).</summary>
+    Private Sub btnPopis_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPopis.ItemClick
+        PrintableComponentLink1.CreateDocument()
+        PrintableComponentLink1.ShowRibbonPreview(LookAndFeel)
+    End Sub
+
+    ''' <summary>Delete removes the focused payment method from the invoice's payments.</summary>
+    Private Sub GVNacinPlacanja_KeyDown(sender As Object, e As KeyEventArgs) Handles GVNacinPlacanja.KeyDown
+        If e.KeyCode = Keys.Delete AndAlso GVNacinPlacanja.FocusedRowHandle >= 0 Then GVNacinPlacanja.DeleteRow(GVNacinPlacanja.FocusedRowHandle)
+    End Sub
 #End Region
 
 End Class

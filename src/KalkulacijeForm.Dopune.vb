@@ -89,4 +89,12 @@ Partial Public Class KalkulacijeForm
         End If
     End Sub
 
+#Region "Handlers"
+    ''' <summary>The header list as it is shown, previewed through PrintableComponentLink1.</summary>
+    Private Sub btnPopis_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPopis.ItemClick
+        PrintableComponentLink1.CreateDocument()
+        PrintableComponentLink1.ShowRibbonPreview(LookAndFeel)
+    End Sub
+#End Region
+
 End Class

@@ -693,4 +693,18 @@ Partial Public Class POSForm
     End Sub
 #End Region
 
+#Region "Izmjena stavke"
+    ''' <summary>
+    ''' The edited line's amount follows its quantity, price and discount, computed by classRMSta as
+    ''' DodajStavku computes a line (IzmjeniProc loaded the article into myArtikalStruktura).
+    ''' </summary>
+    Private Sub IzmjenaStavke_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles ceKolicina2.Validating, ceCijena2.Validating, cePopust2.Validating
+        If String.IsNullOrWhiteSpace(myArtikalStruktura.Sifra) Then Exit Sub
+        Dim sta As classRMSta = IzracunajStavku(myArtikalStruktura.Sifra, NullToNula(ceKolicina2.EditValue), myArtikalStruktura.NC, myArtikalStruktura.VPC,
+                                                NullToNula(ceCijena2.EditValue), NullToNula(cePopust2.EditValue), CDec(myArtikalStruktura.PorezPos))
+        ceIznos2.EditValue = FMDec(sta.P29_RMS_IZLAZMPV, 2)
+        sta.Dispose()
+    End Sub
+#End Region
+
 End Class
