@@ -550,16 +550,24 @@ Partial Public Class FaktureForm
     End Sub
 
     ''' <summary>
+    ''' Lines of the focused invoice may be entered: the button (when it was pressed) is on, the right
+    ''' is 2 or more (else the warning) and a header row is focused.
+    ''' </summary>
+    Private Function MozeUnosStavke(ByVal dugme As Control, ByVal pritisnutoJeDugme As Boolean) As Boolean
+        If pritisnutoJeDugme AndAlso Not dugme.Enabled Then Return False
+        If trenutnoPravo < 2 Then
+            WarningMessage(LR(2180, -1))
+            Return False
+        End If
+        Return GVZag.FocusedRowHandle >= 0
+    End Function
+
+    ''' <summary>
     ''' Starts a new line of the focused invoice under a temporary id. From the button
     ''' (pritisnutoJeDugme) the line panel opens; after a saved line it stays open for the next one.
     ''' </summary>
     Private Sub NovaStavka(ByVal pritisnutoJeDugme As Boolean)
-        If pritisnutoJeDugme AndAlso Not btnNovaStavka.Enabled Then Exit Sub
-        If trenutnoPravo < 2 Then
-            WarningMessage(LR(2180, -1))
-            Exit Sub
-        End If
-        If GVZag.FocusedRowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle Or GVZag.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle Then Exit Sub
+        If Not MozeUnosStavke(btnNovaStavka, pritisnutoJeDugme) Then Exit Sub
         zagid = GVZag.GetFocusedRowCellValue(colRMZ_ID)
         ClearStavke()
         If pritisnutoJeDugme Then
@@ -575,12 +583,7 @@ Partial Public Class FaktureForm
 
     ''' <summary>Loads the focused line into the editors; from the button the line panel opens for changes.</summary>
     Private Sub IzmjeniStavku(ByVal pritisnutoJeDugme As Boolean)
-        If pritisnutoJeDugme AndAlso Not btnIzmjeniStavku.Enabled Then Exit Sub
-        If trenutnoPravo < 2 Then
-            WarningMessage(LR(2180, -1))
-            Exit Sub
-        End If
-        If GVZag.FocusedRowHandle < 0 OrElse GVSta.FocusedRowHandle < 0 Then Exit Sub
+        If Not MozeUnosStavke(btnIzmjeniStavku, pritisnutoJeDugme) OrElse GVSta.FocusedRowHandle < 0 Then Exit Sub
         zagid = GVZag.GetFocusedRowCellValue(colRMZ_ID)
         ClearStavke()
         LoadStavku()
