@@ -91,4 +91,20 @@ Partial Public Class FUFaktureForm
     End Sub
 #End Region
 
+#Region "Servisi"
+    ''' <summary>
+    ''' Invoices from pro-formas (or, on the pro-forma screen, the pro-formas themselves) through
+    ''' FaktureServisiForm for service invoices (isFU, warehouse 1 as the screen's other pieces use);
+    ''' a created invoice comes back through PopulateCallBack.
+    ''' </summary>
+    Private Sub btnServisPredracuni_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnServisPredracuni.ItemClick
+        Using FS As New FaktureServisiForm With {.myVrstaDokumenta = myVrstaDokumenta, .myVrstaSkladista = VrsteSkladista.VeleprodajnoSkladiste,
+                                                 .mySkladiste = 1, .isFU = True, .myPosiljalac = "Fakture"}
+            If GVZag.FocusedRowHandle >= 0 AndAlso myVrstaDokumenta = VrsteDokumenata.VeleprodajniPredracuni Then FS.myID = GVZag.GetFocusedRowCellValue(colID)
+            FS.SetPopulateRMCallBack = AddressOf PopulateCallBack
+            FS.ShowDialog(Me)
+        End Using
+    End Sub
+#End Region
+
 End Class

@@ -247,4 +247,12 @@ Partial Public Class TouchPOSForm
 
 #End Region
 
+#Region "Handlers"
+    ''' <summary>A click on an article's card puts one piece of it on the bill (DodajStavku refuses an unknown or unpriced article).</summary>
+    Private Sub GCArtikli_MouseClick(sender As Object, e As MouseEventArgs) Handles GCArtikli.MouseClick
+        If e.Button <> MouseButtons.Left OrElse CView.FocusedRowHandle < 0 Then Exit Sub
+        DodajStavku(NullToPrazno(CView.GetFocusedRowCellValue(colART_SIFRA)), "", 1D, 0D)
+    End Sub
+#End Region
+
 End Class
