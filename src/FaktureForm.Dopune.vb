@@ -514,11 +514,7 @@ Partial Public Class FaktureForm
 
     ''' <summary>A new invoice of the chosen warehouse under a temporary id and the next free number; SnimiZaglavlje saves it.</summary>
     Private Sub NovoZaglavlje()
-        If Not btnNovoZaglavlje.Enabled Then Exit Sub
-        If trenutnoPravo < 2 Then
-            WarningMessage(LR(2179)) 'Nemate pravo kreiranja nove fakture
-            Exit Sub
-        End If
+        If Not btnNovoZaglavlje.Enabled OrElse Not ImaPravoUnosa(2179) Then Exit Sub 'Nemate pravo kreiranja nove fakture
         If _Konto = 0 Or _Konto = -1 Then Exit Sub
         ClearZaglavlje()
         isNew = True
@@ -534,11 +530,7 @@ Partial Public Class FaktureForm
 
     ''' <summary>Opens the focused invoice's header for changes.</summary>
     Private Sub IzmjeniZaglavlje()
-        If Not btnIzmjeniZaglavlje.Enabled Then Exit Sub
-        If trenutnoPravo < 2 Then
-            WarningMessage(LR(2169)) 'Nemate pravo izmjene starih faktura
-            Exit Sub
-        End If
+        If Not btnIzmjeniZaglavlje.Enabled OrElse Not ImaPravoUnosa(2169) Then Exit Sub 'Nemate pravo izmjene starih faktura
         If GVZag.FocusedRowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle Or GVZag.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle Then Exit Sub
         SetHourGlass(True)
         ClearZaglavlje()
@@ -549,17 +541,20 @@ Partial Public Class FaktureForm
         SetHourGlass(False)
     End Sub
 
+    ''' <summary>Entry needs a right of 2 or more; without it the warning LR(porukaLR) is shown.</summary>
+    Private Function ImaPravoUnosa(ByVal porukaLR As Integer) As Boolean
+        If trenutnoPravo >= 2 Then Return True
+        WarningMessage(LR(porukaLR))
+        Return False
+    End Function
+
     ''' <summary>
     ''' Lines of the focused invoice may be entered: the button (when it was pressed) is on, the right
     ''' is 2 or more (else the warning) and a header row is focused.
     ''' </summary>
     Private Function MozeUnosStavke(ByVal dugme As Control, ByVal pritisnutoJeDugme As Boolean) As Boolean
         If pritisnutoJeDugme AndAlso Not dugme.Enabled Then Return False
-        If trenutnoPravo < 2 Then
-            WarningMessage(LR(2180, -1))
-            Return False
-        End If
-        Return GVZag.FocusedRowHandle >= 0
+        Return ImaPravoUnosa(2180) AndAlso GVZag.FocusedRowHandle >= 0
     End Function
 
     ''' <summary>
@@ -748,10 +743,7 @@ Partial Public Class FaktureForm
         End If
         Dim DTKnjizenja As DataTable = PripremiDTZbirnoPrintanje()
         If DTKnjizenja.Rows.Count = 0 Then Exit Sub
-        Using frmFaktureZbirno As New FaktureZbirnoPrintForm
-            frmFaktureZbirno.myKonto = _Konto
-            frmFaktureZbirno.myPosiljalac = "Fakture"
-            frmFaktureZbirno.DTKnjizenja = DTKnjizenja
+        Using frmFaktureZbirno As New FaktureZbirnoPrintForm With {.myKonto = _Konto, .myPosiljalac = "Fakture", .DTKnjizenja = DTKnjizenja}
             frmFaktureZbirno.ShowDialog(Me)
         End Using
     End Sub
