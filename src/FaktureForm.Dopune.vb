@@ -712,13 +712,6 @@ Partial Public Class FaktureForm
         PopulateGridZagPrekoKlase()
     End Sub
 
-    ''' <summary>The complaint reference (RF) belongs only to a complaint invoice.</summary>
-    Private Sub ComboVrstaFakture_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboVrstaFakture.SelectedIndexChanged
-        Dim reklamirana As Boolean = (ComboVrstaFakture.SelectedIndex = VrsteFaktureIndex.ReklamiranaFaktura)
-        lblRF.Visible = reklamirana
-        txtRF.Visible = reklamirana
-    End Sub
-
     Private Sub btnServisPredracuni_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnServisPredracuni.ItemClick
         Servisi(0)
     End Sub
