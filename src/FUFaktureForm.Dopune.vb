@@ -74,4 +74,37 @@ Partial Public Class FUFaktureForm
         If ZavrsiSnimanjeReda(GVZag, colID, OldID, newID, sMessage) Then btnNovaStavka.Enabled = True
     End Sub
 
+#Region "Handlers"
+    ''' <summary>The lines of the focused invoice, as FaktureForm shows them.</summary>
+    Private Sub GVZag_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GVZag.FocusedRowChanged
+        If isLoading Then Exit Sub
+        If GVZag.FocusedRowHandle >= 0 Then
+            PopulateGridStavke(GVZag.GetFocusedRowCellValue(colID))
+        Else
+            GCSta.DataSource = Nothing
+        End If
+        ButtonsEnabled()
+    End Sub
+
+    Private Sub GVZagGVSta_MouseDown(sender As Object, e As MouseEventArgs) Handles GVZag.MouseDown, GVSta.MouseDown
+        FaktureForm.PokaziMenuKolona(CType(sender, DevExpress.XtraGrid.Views.Grid.GridView), e)
+    End Sub
+#End Region
+
+#Region "Servisi"
+    ''' <summary>
+    ''' Invoices from pro-formas (or, on the pro-forma screen, the pro-formas themselves) through
+    ''' FaktureServisiForm for service invoices (isFU, warehouse 1 as the screen's other pieces use);
+    ''' a created invoice comes back through PopulateCallBack.
+    ''' </summary>
+    Private Sub btnServisPredracuni_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnServisPredracuni.ItemClick
+        Using FS As New FaktureServisiForm With {.myVrstaDokumenta = myVrstaDokumenta, .myVrstaSkladista = VrsteSkladista.VeleprodajnoSkladiste,
+                                                 .mySkladiste = 1, .isFU = True, .myPosiljalac = "Fakture"}
+            If GVZag.FocusedRowHandle >= 0 AndAlso myVrstaDokumenta = VrsteDokumenata.VeleprodajniPredracuni Then FS.myID = GVZag.GetFocusedRowCellValue(colID)
+            FS.SetPopulateRMCallBack = AddressOf PopulateCallBack
+            FS.ShowDialog(Me)
+        End Using
+    End Sub
+#End Region
+
 End Class
