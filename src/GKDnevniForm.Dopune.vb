@@ -123,6 +123,26 @@ Partial Public Class GKDnevniForm
         Next
     End Sub
 
+    ''' <summary>Runs the import chosen in comboOpcije (order as in PopulateComboOpcije); the index is reset under isLoading so the same one can be chosen again.</summary>
+    Private Sub comboOpcije_SelectedIndexChanged(sender As Object, e As EventArgs) Handles comboOpcije.SelectedIndexChanged
+        If isLoading Then Exit Sub
+        Select Case comboOpcije.SelectedIndex
+            Case 0
+                Import_CSV()
+            Case 1
+                Import_XLS()
+            Case 2
+                Import_XLSX()
+            Case 3
+                ImportExportDiners()
+            Case 4
+                Import_XLS_Blagajna()
+        End Select
+        isLoading = True
+        comboOpcije.SelectedIndex = -1
+        isLoading = False
+    End Sub
+
     ''' <summary>The selected orders of the tree as the reports take them: "'VN-NALOG-GODINA','...'".</summary>
     Private Function OdabraniNalozi() As String
         Dim lista As New List(Of String)

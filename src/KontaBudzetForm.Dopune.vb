@@ -102,4 +102,26 @@ Partial Public Class KontaBudzetForm
         PrintajLink(PrintableComponentLink1, LookAndFeel)
     End Sub
 
+    ''' <summary>
+    ''' Spreads the year total of the given month editors (as Racunaj adds them) evenly over the twelve
+    ''' months, rounded to 2 decimals; December takes the rounding remainder. The totals follow.
+    ''' </summary>
+    Private Sub Rasporedi(ByVal editori() As DevExpress.XtraEditors.CalcEdit)
+        Dim ukupno As Decimal = editori.Sum(Function(ce) CDec(NullToNesto(ce.EditValue, 0)))
+        Dim mjesecno As Decimal = Math.Round(ukupno / 12D, 2)
+        For i As Integer = 0 To 10
+            editori(i).EditValue = mjesecno
+        Next
+        editori(11).EditValue = ukupno - mjesecno * 11D
+        Racunaj()
+    End Sub
+
+    Private Sub cmdRaporediBudget_Click(sender As Object, e As EventArgs) Handles cmdRaporediBudget.Click
+        Rasporedi(EditoriBudzeta())
+    End Sub
+
+    Private Sub cmdRaporediRebalans_Click(sender As Object, e As EventArgs) Handles cmdRaporediRebalans.Click
+        Rasporedi(EditoriRebalansa())
+    End Sub
+
 End Class
