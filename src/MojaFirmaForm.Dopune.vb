@@ -150,4 +150,52 @@ Partial Public Class MojaFirmaForm
         End If
     End Sub
 
+    Private Sub PictureHeader_ImageChanged(sender As Object, e As EventArgs) Handles PictureHeader.ImageChanged
+        bSlikaHeaderPromjenjena = True
+    End Sub
+
+    Private Sub PictureFooter_ImageChanged(sender As Object, e As EventArgs) Handles PictureFooter.ImageChanged
+        bSlikaFooterPromjenjena = True
+    End Sub
+
+    ''' <summary>A click on the header or footer picture (its hand cursor) picks the picture from a file.</summary>
+    Private Sub Picture_MouseClick(sender As Object, e As MouseEventArgs) Handles PictureHeader.MouseClick, PictureFooter.MouseClick
+        If e.Button <> MouseButtons.Left Then Exit Sub
+        Using ofd As New OpenFileDialog
+            ofd.Filter = "Slike|*.jpg;*.jpeg;*.png;*.bmp;*.gif"
+            If ofd.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+            CType(sender, DevExpress.XtraEditors.PictureEdit).Image = Image.FromFile(ofd.FileName)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The caption's "click to save": a changed header or footer picture is sent in the firm's image
+    ''' format (classMojaFirmaImages.SaveImage), an emptied one is deleted, as the article pictures are.
+    ''' </summary>
+    Private Sub SnimiSliku(ByVal JeLiHeader As Boolean)
+        If Not If(JeLiHeader, bSlikaHeaderPromjenjena, bSlikaFooterPromjenjena) Then Exit Sub
+        Dim slika As Image = If(JeLiHeader, PictureHeader, PictureFooter).Image
+        If slika Is Nothing Then
+            classMojaFirmaImages.DeleteImage(JeLiHeader)
+        Else
+            Using ms As New MemoryStream
+                slika.Save(ms, If(GetFirma.ImageExtenzija = ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg, System.Drawing.Imaging.ImageFormat.Png))
+                classMojaFirmaImages.SaveImage(JeLiHeader, ms.ToArray())
+            End Using
+        End If
+        If JeLiHeader Then
+            bSlikaHeaderPromjenjena = False
+        Else
+            bSlikaFooterPromjenjena = False
+        End If
+    End Sub
+
+    Private Sub imgHeader_Click(sender As Object, e As EventArgs) Handles imgHeader.Click
+        SnimiSliku(True)
+    End Sub
+
+    Private Sub imgFooter_Click(sender As Object, e As EventArgs) Handles imgFooter.Click
+        SnimiSliku(False)
+    End Sub
+
 End Class
