@@ -132,4 +132,115 @@ Partial Public Class PartneriForm
         End If
     End Sub
 
+    ''' <summary>Empties the editor panel for a new partner: every editor blank, active, a legal entity.</summary>
+    Private Sub ClearFields(ByVal kontejner As Control)
+        For Each c As Control In kontejner.Controls
+            If TypeOf c Is DevExpress.XtraEditors.TextEdit Then
+                CType(c, DevExpress.XtraEditors.TextEdit).EditValue = Nothing
+            Else
+                ClearFields(c)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>A new partner in the editor panel.</summary>
+    Private Sub Novi()
+        If Not btnNovi.Visible Then Exit Sub
+        LockBasicWindow(True)
+        ClearFields(pnl)
+        ceAktivno.Checked = True
+        cePravno.Checked = True
+        txtSifra.Enabled = True
+        isNew = True
+        txtSifra.Focus()
+    End Sub
+
+    ''' <summary>The focused partner of the list (or of the cards) in the editor panel; its code stays fixed.</summary>
+    Private Sub Izmjeni()
+        Dim sifra As String = FokusiranaSifra()
+        If Not btnIzmjeni.Enabled OrElse sifra = "" Then Exit Sub
+        LockBasicWindow(True)
+        ClearFields(pnl)
+        LoadFields(sifra)
+        isNew = False
+        txtSifra.Enabled = False
+        txtNaziv.Focus()
+    End Sub
+
+    Private Function FokusiranaSifra() As String
+        If CardView Is GCC.MainView Then Return NullToPrazno(CardView.GetFocusedRowCellValue(crdP_SIFRA))
+        Return NullToPrazno(GView.GetFocusedRowCellValue(colP_SIFRA))
+    End Function
+
+    ''' <summary>
+    ''' Opened as a picker (PoziviPartnerForm.FormaPoziv): the focused partner goes back through the
+    ''' callbacks the caller set and the list closes with OK; otherwise the partner is opened for a change.
+    ''' </summary>
+    Private Sub Odaberi()
+        If mojPoziv <> PoziviPartnerForm.FormaPoziv Then
+            Izmjeni()
+            Exit Sub
+        End If
+        Dim sifra As String = FokusiranaSifra()
+        If sifra = "" Then Exit Sub
+        Using p As New classPartneri(sifra)
+            If _SetPartnerCallBack IsNot Nothing Then _SetPartnerCallBack.Invoke(sifra, p.Naziv)
+            If _SetPartnerPuniCallBack IsNot Nothing Then _SetPartnerPuniCallBack.Invoke(sifra, p.Naziv, p.PDVKnjigaKUF, p.PDVKnjigaKIF, p.USistemuPDV, p.DrzavaPartnera = GetFirma.DrzavaID,
+                                                                                          p.Upozorenje, p.TIP, p.IsZabranjeneFakture, p.DogovoreniDPO)
+        End Using
+        If _SetPrimalacCallBack IsNot Nothing Then _SetPrimalacCallBack.Invoke(sifra, classPartneri.GetPartnerOsnovniInfo(sifra))
+        DialogResult = DialogResult.OK
+    End Sub
+
+    Private Sub btnNovi_Click(sender As Object, e As EventArgs) Handles btnNovi.Click
+        Novi()
+    End Sub
+
+    Private Sub btnIzmjeni_Click(sender As Object, e As EventArgs) Handles btnIzmjeni.Click
+        Izmjeni()
+    End Sub
+
+    ''' <summary>While a partner is entered the button carries LR(162) and saves; otherwise it prints the list.</summary>
+    Private Sub btnPrintaj_Click(sender As Object, e As EventArgs) Handles btnPrintaj.Click
+        If isLockedWindow Then
+            Snimi()
+        Else
+            PrintajLink(PrintableComponent1, LookAndFeel)
+        End If
+    End Sub
+
+    Private Sub btnIzlaz_Click(sender As Object, e As EventArgs) Handles btnIzlaz.Click
+        If isLockedWindow Then
+            Sviraj("OTKAZ")
+            LockBasicWindow(False)
+            ButtonsEnabled()
+        Else
+            Sviraj("IZLAZ")
+            Close()
+        End If
+    End Sub
+
+    Private Sub GView_KeyDown(sender As Object, e As KeyEventArgs) Handles GView.KeyDown, CardView.KeyDown
+        If e.KeyCode = Keys.Enter Then Odaberi()
+    End Sub
+
+    Private Sub GView_RowClick(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowClickEventArgs) Handles GView.RowClick
+        If e.Button = MouseButtons.Left AndAlso e.Clicks >= 2 AndAlso e.RowHandle >= 0 Then Odaberi()
+    End Sub
+
+    Private Sub CardView_MouseDown(sender As Object, e As MouseEventArgs) Handles CardView.MouseDown
+        If e.Button = MouseButtons.Left AndAlso e.Clicks >= 2 Then Odaberi()
+    End Sub
+
+    ''' <summary>The bank-account captions follow the partner type, as LoadFields sets them (an employee's are his accounts).</summary>
+    Private Sub TipPartnera_CheckedChanged(sender As Object, e As EventArgs) Handles cePravno.CheckedChanged, ceFizicko.CheckedChanged, ceZaposleni.CheckedChanged
+        If ceZaposleni.Checked Then
+            lblRacun1.Text = LR(1441)
+            lblRacun2.Text = LR(1442)
+        Else
+            lblRacun1.Text = LR(223) & " 1"
+            lblRacun2.Text = LR(223) & " 2"
+        End If
+    End Sub
+
 End Class
