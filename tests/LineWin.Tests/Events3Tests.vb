@@ -1,0 +1,65 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports LineWin
+
+' Events of the third group of screens reach the handlers written or joined for them. Each test
+' raises the event on the control (its protected On<Event> method, as Windows Forms does) and
+' checks what the screen's handler gives back; the look-ups read the program's caches.
+Public Class Events3Tests
+
+    Private Shared Sub LostFocus(ByVal ctl As Control)
+        GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, New Object() {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub PartneriFormEmployeeTypeGivesTheEmployeesAccountCaptions()
+        Using f As New PartneriForm(0)
+            f.ceZaposleni.Checked = True
+            Assert.Equal(modPomocneFunkcije.LR(1441), f.lblRacun1.Text)
+            f.cePravno.Checked = True
+            Assert.Equal(modPomocneFunkcije.LR(223) & " 1", f.lblRacun1.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RealUgovoriFormServiceCodeFillsTheArticleName()
+        Dim dt As New DataTable("tblArtikli")
+        dt.Columns.Add("ART_SIFRA", GetType(String))
+        dt.Columns.Add("ART_NAZIV", GetType(String))
+        dt.Rows.Add("U1", "Održavanje")
+        dt.PrimaryKey = New DataColumn() {dt.Columns("ART_SIFRA")}
+        classArtikal.cacheArtikli = dt
+        Using f As New RealUgovoriForm()
+            f.txtSifra.Text = "U1"
+            LostFocus(f.txtSifra)
+            Assert.Equal("Održavanje", f.lbnSifra.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PutniInoFormEnterOnTheListOpensTheOrderInTheEditor()
+        Dim dt As New DataTable("PutniIno")
+        For Each kolona As String In {"PI_GODINA", "PI_BROJ", "PI_GOSP", "PI_KOJI", "PI_IMA", "PI_POSLU", "PI_NAPUTDAN", "PI_NAPUTSATI", "PI_TRAJATI", "PI_PRAVAC", "PI_PREVOZ",
+                                      "PI_OBEZBJEDENI", "PI_DNEVNICA", "PI_DNEVNICA2", "PI_VAL1", "PI_IZNOS1", "PI_VAL2", "PI_IZNOS2", "PI_VAL3", "PI_IZNOS3", "PI_VAL4", "PI_IZNOS4", "PI_DANA"}
+            dt.Columns.Add(kolona, If(kolona = "PI_NAPUTDAN", GetType(Date), GetType(String)))
+        Next
+        Dim red As DataRow = dt.NewRow()
+        red("PI_BROJ") = "0007/2026"
+        red("PI_GOSP") = "Marko Marić"
+        red("PI_PRAVAC") = "Beč"
+        red("PI_NAPUTDAN") = #3/2/2026#
+        dt.Rows.Add(red)
+        Using f As New PutniInoForm()
+            f.GControl.DataSource = dt
+            f.GView.FocusedRowHandle = 0
+            f.btnIzmjeni.Enabled = True
+            GetType(DevExpress.XtraGrid.Views.Base.BaseView).GetMethod("OnHostKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.FlattenHierarchy) _
+                .Invoke(f.GView, New Object() {New KeyEventArgs(Keys.Enter)})
+            Assert.Equal("0007/2026", f.txtPI_BROJ.Text)
+            Assert.Equal("Marko Marić", f.txtPI_GOSP.Text)
+            Assert.Equal("Beč", f.txtPI_PRAVAC.Text)
+            Assert.False(f.txtPI_BROJ.Enabled)
+        End Using
+    End Sub
+
+End Class
