@@ -70,4 +70,51 @@ Partial Public Class PolitikeForm
         ceAktivno.Checked = True
     End Sub
 
+    ''' <summary>
+    ''' The policies of this screen's kind (PopulateGrid), the options, the saved layout and the
+    ''' partner list beside the editor (active partners of the cache, myFilterPartneri).
+    ''' </summary>
+    Private Sub PolitikeForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        isLoading = True
+        If MyTitle <> "" Then Me.Text = MyTitle
+        PopulateGrid()
+        PopulateComboOpcije()
+        LoadUserSettings()
+        If classPartneri.cachePartneri IsNot Nothing Then GCPartneri.DataSource = New DataView(classPartneri.cachePartneri, myFilterPartneri, "P_SIFRA", DataViewRowState.CurrentRows)
+        isLockedWindow = False
+        isLoading = False
+    End Sub
+
+    ''' <summary>A new policy in the emptied editor.</summary>
+    Private Sub btnNovi_Click(sender As Object, e As EventArgs) Handles btnNovi.Click
+        ClearFields()
+        LockBasicWindow(True)
+        isNew = True
+        MyID = 0
+        POL_NAZIV_2.Focus()
+    End Sub
+
+    ''' <summary>Leaves the editor without saving.</summary>
+    Private Sub btnOtkazi_Click(sender As Object, e As EventArgs) Handles btnOtkazi.Click
+        Sviraj("OTKAZ")
+        LockBasicWindow(False)
+        ButtonsEnabled()
+    End Sub
+
+    Private Sub btnIzlaz_Click(sender As Object, e As EventArgs) Handles btnIzlaz.Click
+        If isLockedWindow Then
+            btnOtkazi_Click(sender, e)
+        Else
+            Sviraj("IZLAZ")
+            Close()
+        End If
+    End Sub
+
+    ''' <summary>A double click on the partner list beside the editor makes that partner the policy's partner.</summary>
+    Private Sub GVPartneri_RowClick(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowClickEventArgs) Handles GVPartneri.RowClick
+        If e.Button <> MouseButtons.Left OrElse e.Clicks < 2 OrElse e.RowHandle < 0 Then Exit Sub
+        POL_PARTNER_2.Text = NullToPrazno(GVPartneri.GetRowCellValue(e.RowHandle, col_P_SIFRA))
+        lbnPartner.Text = NullToPrazno(GVPartneri.GetRowCellValue(e.RowHandle, col_P_NAZIV))
+    End Sub
+
 End Class
