@@ -91,4 +91,46 @@ Partial Public Class GKImportIzvoda
         GCC.RefreshDataSource()
     End Sub
 
+    ''' <summary>One firm setting kept and sent, as the Syvoza import keeps its folders.</summary>
+    Private Sub SnimiPostavku(ByVal Naziv As String, ByVal Value1 As String, ByVal Value2 As String)
+        If FirmaSettings.Contains(Naziv) Then
+            FirmaSettings(Naziv).Value1 = Value1
+            FirmaSettings(Naziv).Value2 = Value2
+        Else
+            Dim m As New classFirmaSettings
+            m.Naziv = Naziv
+            m.Value1 = Value1
+            m.Value2 = Value2
+            m.uBazi = 0
+            FirmaSettings.Add(m, Naziv)
+        End If
+        SnimiPromjeneFirmaSettings(0, Naziv)
+    End Sub
+
+    ''' <summary>
+    ''' Option 0 keeps the chosen layout (ImportIzvoda_Index) and the turnover type with the
+    ''' partner option (ImportIzvoda_Tip, Value1 and Value2) as the firm's defaults that Load restores.
+    ''' </summary>
+    Private Sub cboOpcije_EditValueChanged(sender As Object, e As EventArgs) Handles cboOpcije.EditValueChanged
+        If isLoading OrElse cboOpcije.EditValue Is Nothing Then Exit Sub
+        If cboOpcije.EditValue.ToString = "0" Then
+            SnimiPostavku(FirmaSettingsEnum.ImportIzvoda_Index.ToString, CStr(cboBanke.SelectedIndex), "")
+            SnimiPostavku(FirmaSettingsEnum.ImportIzvoda_Tip.ToString, CStr(rgPromet.SelectedIndex), cePrepisiPartnera.Checked.ToString)
+        End If
+        cboOpcije.EditValue = Nothing
+    End Sub
+
+    ''' <summary>Another statement layout has its own learned rules: they are read anew, and a chosen file is read again in that layout.</summary>
+    Private Sub cboBanke_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboBanke.SelectedIndexChanged
+        If isLoading Then Exit Sub
+        pravilaDT = Nothing
+        If txtDatoteka.Text <> "" Then PrikaziGridNakonOdabiraFajla()
+    End Sub
+
+    ''' <summary>The learned rules (read with the statement) are applied to its lines again.</summary>
+    Private Sub cmdPreracun_Click(sender As Object, e As EventArgs) Handles cmdPreracun.Click
+        If pravilaDT Is Nothing Then Exit Sub
+        Pridruzivanje()
+    End Sub
+
 End Class
