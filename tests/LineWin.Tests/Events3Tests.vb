@@ -11,6 +11,11 @@ Public Class Events3Tests
         GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, New Object() {EventArgs.Empty})
     End Sub
 
+    ' A button of a form that is not shown takes no PerformClick; its click is raised as Windows Forms raises it.
+    Private Shared Sub Click(ByVal ctl As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, New Object() {EventArgs.Empty})
+    End Sub
+
     <Fact>
     Public Sub PartneriFormEmployeeTypeGivesTheEmployeesAccountCaptions()
         Using f As New PartneriForm(0)
@@ -59,6 +64,43 @@ Public Class Events3Tests
             Assert.Equal("Marko Marić", f.txtPI_GOSP.Text)
             Assert.Equal("Beč", f.txtPI_PRAVAC.Text)
             Assert.False(f.txtPI_BROJ.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PolitikeFormNewPolicyStartsEmptyAndActive()
+        Using f As New PolitikeForm(0)
+            f.POL_NAZIV_2.Text = "Stara akcija"
+            f.ceAktivno.Checked = False
+            Click(f.btnNovi)
+            Assert.Equal("", f.POL_NAZIV_2.Text)
+            Assert.True(f.ceAktivno.Checked)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GKImportIzvodaRecalculationGivesTheLineTheLearnedAccount()
+        Dim stavke As New DataTable("Izvod")
+        For Each kolona As String In {"Konto", "Partner", "NALOGOPRIMAC_1", "NALOGOPRIMAC_2", "NALOGOPRIMAC_3", "KNJIZENJE", "Nauceno"}
+            stavke.Columns.Add(kolona, GetType(String))
+        Next
+        stavke.Rows.Add("", "", "ELEKTROPRIVREDA", "", "", "D", "0")
+        Dim pravila As New DataTable("Pravila")
+        pravila.Columns.Add("Tip", GetType(Integer))
+        pravila.Columns.Add("DugPot", GetType(Integer))
+        pravila.Columns.Add("Uslov1", GetType(String))
+        pravila.Columns.Add("Konto", GetType(String))
+        pravila.Columns.Add("Partner", GetType(String))
+        pravila.Rows.Add(0, 0, "ELEKTROPRIVREDA", "4320", "K1")
+        Using f As New GKImportIzvoda()
+            f.cboBanke.Properties.Items.Add("Izvod 0")
+            f.cboBanke.SelectedIndex = 0
+            f.GCC.DataSource = New DataView(stavke)
+            GetType(GKImportIzvoda).GetField("pravilaDT", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, pravila)
+            Click(f.cmdPreracun)
+            Assert.Equal("4320", stavke.Rows(0)("Konto"))
+            Assert.Equal("K1", stavke.Rows(0)("Partner"))
+            Assert.Equal("1", stavke.Rows(0)("Nauceno"))
         End Using
     End Sub
 
