@@ -117,4 +117,30 @@ Partial Public Class PolitikeForm
         lbnPartner.Text = NullToPrazno(GVPartneri.GetRowCellValue(e.RowHandle, col_P_NAZIV))
     End Sub
 
+    ''' <summary>
+    ''' A report of the focused policy's action: by its id (PoNazivu False) or by its name, all
+    ''' policies of that name (True), with the policy's warehouse, as the reports take them.
+    ''' </summary>
+    Private Sub PrikaziAkciju(ByVal Izvjestaj As Func(Of String, Integer, DevExpress.XtraReports.UI.XtraReport), ByVal PoNazivu As Boolean)
+        If GView.FocusedRowHandle < 0 Then Exit Sub
+        Dim id As Integer = CInt(GView.GetFocusedRowCellValue(colPolitikaID))
+        Dim skladiste As Integer = 0
+        Dim red As DataRow = classPolitike.cachePolitike.Rows.Find(id)
+        If red IsNot Nothing AndAlso IsNumeric(classPolitike.Prazno2Posto(red("POL_SKLADISTE"))) Then skladiste = CInt(classPolitike.Prazno2Posto(red("POL_SKLADISTE")))
+        Dim alat As New DevExpress.XtraReports.UI.ReportPrintTool(Izvjestaj(If(PoNazivu, NullToPrazno(GView.GetFocusedRowCellValue(colNaziv)), CStr(id)), skladiste), False)
+        alat.ShowRibbonPreview()
+    End Sub
+
+    Private Sub cm_OdlukaAkcija_Click(sender As Object, e As EventArgs) Handles cm_OdlukaAkcija.Click, cm_OdlukaAkcijaNaziv.Click
+        PrikaziAkciju(Function(pol, sklad) New RMAkcijaOdlukaReport(pol, CStr(sklad)), sender Is cm_OdlukaAkcijaNaziv)
+    End Sub
+
+    Private Sub cm_AkcijskeLabele_Click(sender As Object, e As EventArgs) Handles cm_AkcijskeLabele.Click, cm_AkcijskeLabeleNaziv.Click
+        PrikaziAkciju(Function(pol, sklad) New RMLabelePopustReport(sklad, pol), sender Is cm_AkcijskeLabeleNaziv)
+    End Sub
+
+    Private Sub cm_AkcijeLabele2x4_Click(sender As Object, e As EventArgs) Handles cm_AkcijeLabele2x4.Click, cm_AkcijeLabele2x4Naziv.Click
+        PrikaziAkciju(Function(pol, sklad) New RMLabelePopust2x4(sklad, pol), sender Is cm_AkcijeLabele2x4Naziv)
+    End Sub
+
 End Class
