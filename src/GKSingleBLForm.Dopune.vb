@@ -116,4 +116,13 @@ Partial Public Class GKSingleBLForm
         f.Close()
     End Sub
 
+    ''' <summary>A changed VAT amount leaves the base as the rest of the amount (type 152 out, 153 in), as the base editors keep the VAT.</summary>
+    Private Sub cePDVIznos_LostFocus(sender As Object, e As EventArgs) Handles cePDVIznos.LostFocus
+        If _TipKonta = "152" AndAlso NullToNula(ceDuguje.EditValue) <> 0 Then
+            ceOsnovicaIzlaz.EditValue = FMDec(NullToNula(ceDuguje.EditValue) - NullToNula(cePDVIznos.EditValue), 2)
+        ElseIf _TipKonta = "153" AndAlso NullToNula(cePotrazuje.EditValue) <> 0 Then
+            ceOsnovicaUlaz.EditValue = FMDec(NullToNula(cePotrazuje.EditValue) - NullToNula(cePDVIznos.EditValue), 2)
+        End If
+    End Sub
+
 End Class
