@@ -14,44 +14,25 @@ Partial Public Class PlateStatistikaForm
         Return {LookUpKadrovska, LookUpOsnovice, LookUpDodaci, LookUpObustave}
     End Function
 
-    Private Function KlijentCommon() As CloudCommonClient
-        Dim cs As New CloudCommonClient
-        cs.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
-        cs.ClientCredentials.UserName.Password = gAutoLoginPassword
-        cs.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudCommon"))
-        Return cs
-    End Function
-
     ''' <summary>
     ''' The data of a tab's statistic (SolreRel Statistika_Kadrovska, _Osnovice, _Dodaci, _Obustave:
     ''' the packed data set, unpacked by UnZip_MS_HDD) into its pivot, once.
     ''' </summary>
     Private Sub UcitajPodatke(ByVal Tab As Integer)
         If Tab < 0 OrElse Tab > 3 OrElse Pivoti()(Tab).DataSource IsNot Nothing Then Exit Sub
-        Dim sl As New SolreRel.SolreRelClient
-        sl.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
-        sl.ClientCredentials.UserName.Password = gAutoLoginPassword
-        sl.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("SolreRel"))
-        Dim poruka As String = ""
-        Try
-            Dim podaci() As Byte
-            Select Case Tab
-                Case 0 : podaci = sl.Statistika_Kadrovska(gFirmaGUID, poruka)
-                Case 1 : podaci = sl.Statistika_Osnovice(gFirmaGUID, poruka)
-                Case 2 : podaci = sl.Statistika_Dodaci(gFirmaGUID, poruka)
-                Case Else : podaci = sl.Statistika_Obustave(gFirmaGUID, poruka)
-            End Select
-            sl.Close()
-            If poruka <> "" Then
-                GlobalServiceMessage("PlateStatistikaForm-UcitajPodatke", poruka)
-                Exit Sub
-            End If
-            Dim ds As DataSet = UnZip_MS_HDD(New IO.MemoryStream(podaci))
-            If ds.Tables.Count > 0 Then Pivoti()(Tab).DataSource = ds.Tables(0)
-        Catch ex As Exception
-            sl.Abort()
-            GlobalServiceMessage("PlateStatistikaForm-UcitajPodatke", ex.ToString)
-        End Try
+        Dim podaci() As Byte = Nothing
+        If Not Pozovi(Prijavi(New SolreRel.SolreRelClient, "SolreRel"), Function(sl)
+                                                                           Dim poruka As String = ""
+                                                                           Select Case Tab
+                                                                               Case 0 : podaci = sl.Statistika_Kadrovska(gFirmaGUID, poruka)
+                                                                               Case 1 : podaci = sl.Statistika_Osnovice(gFirmaGUID, poruka)
+                                                                               Case 2 : podaci = sl.Statistika_Dodaci(gFirmaGUID, poruka)
+                                                                               Case Else : podaci = sl.Statistika_Obustave(gFirmaGUID, poruka)
+                                                                           End Select
+                                                                           Return poruka
+                                                                       End Function, "PlateStatistikaForm-UcitajPodatke") Then Exit Sub
+        Dim ds As DataSet = UnZip_MS_HDD(New IO.MemoryStream(podaci))
+        If ds.Tables.Count > 0 Then Pivoti()(Tab).DataSource = ds.Tables(0)
     End Sub
 
     ''' <summary>Saves the tab's pivot layout as the chosen definition, or under a new name when none is chosen (STA_ID 0).</summary>
@@ -68,15 +49,10 @@ Partial Public Class PlateStatistikaForm
         If naziv = "" Then Exit Sub
         Dim ms As New IO.MemoryStream
         Pivoti()(Tab).SaveLayoutToStream(ms)
-        Dim cs As CloudCommonClient = KlijentCommon()
-        Try
-            cs.Statistika_Snimi(gFirmaGUID, staId, naziv, 0, CShort(Tab + 1), ms.ToArray())
-            cs.Close()
-            OKMessage("Snimljeno!")
-        Catch ex As Exception
-            cs.Abort()
-            GlobalServiceMessage("PlateStatistikaForm-Snimi", ex.ToString)
-        End Try
+        If Pozovi(Prijavi(New CloudCommonClient, "CloudCommon"), Function(cs)
+                                                                     cs.Statistika_Snimi(gFirmaGUID, staId, naziv, 0, CShort(Tab + 1), ms.ToArray())
+                                                                     Return ""
+                                                                 End Function, "PlateStatistikaForm-Snimi") Then OKMessage("Snimljeno!")
     End Sub
 
     ''' <summary>Puts the chosen saved definition's layout on the tab's pivot.</summary>
@@ -86,17 +62,14 @@ Partial Public Class PlateStatistikaForm
             WarningMessage("Odaberite izvještaj!")
             Exit Sub
         End If
-        Dim cs As CloudCommonClient = KlijentCommon()
-        Try
-            Dim radio As Short
-            Dim podaci() As Byte = cs.Statistika_Load(gFirmaGUID, CInt(lookup.EditValue), radio)
-            cs.Close()
-            Pivoti()(Tab).ForceInitialize()
-            Pivoti()(Tab).RestoreLayoutFromStream(New IO.MemoryStream(podaci))
-        Catch ex As Exception
-            cs.Abort()
-            GlobalServiceMessage("PlateStatistikaForm-Ucitaj", ex.ToString)
-        End Try
+        Dim podaci() As Byte = Nothing
+        If Not Pozovi(Prijavi(New CloudCommonClient, "CloudCommon"), Function(cs)
+                                                                         Dim radio As Short
+                                                                         podaci = cs.Statistika_Load(gFirmaGUID, CInt(lookup.EditValue), radio)
+                                                                         Return ""
+                                                                     End Function, "PlateStatistikaForm-Ucitaj") Then Exit Sub
+        Pivoti()(Tab).ForceInitialize()
+        Pivoti()(Tab).RestoreLayoutFromStream(New IO.MemoryStream(podaci))
     End Sub
 
     ''' <summary>Deletes the chosen saved definition after the question.</summary>
@@ -108,15 +81,7 @@ Partial Public Class PlateStatistikaForm
         End If
         ShowYesNo("Da li želite obrisati odabranu definiciju izvještaja?", "", "lorneTra EDI", False)
         If gYesNo = 0 Then Exit Sub
-        Dim cs As CloudCommonClient = KlijentCommon()
-        Try
-            cs.Statistika_BrisiDefiniciju(gFirmaGUID, CInt(lookup.EditValue))
-            cs.Close()
-            OKMessage("Obrisano!")
-        Catch ex As Exception
-            cs.Abort()
-            GlobalServiceMessage("PlateStatistikaForm-BrisiDefiniciju", ex.ToString)
-        End Try
+        If Pozovi(Prijavi(New CloudCommonClient, "CloudCommon"), Function(cs) cs.Statistika_BrisiDefiniciju(gFirmaGUID, CInt(lookup.EditValue)), "PlateStatistikaForm-BrisiDefiniciju") Then OKMessage("Obrisano!")
     End Sub
 
     ''' <summary>The tab's pivot as a CSV file (";" separated, raw values, UTF-8).</summary>
