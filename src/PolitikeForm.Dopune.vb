@@ -72,7 +72,7 @@ Partial Public Class PolitikeForm
 
     ''' <summary>
     ''' The policies of this screen's kind (PopulateGrid), the options, the saved layout and the
-    ''' partner list beside the editor (active partners of the cache, myFilterPartneri).
+    ''' partner list beside the grid (active partners of the cache, myFilterPartneri).
     ''' </summary>
     Private Sub PolitikeForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         isLoading = True
@@ -108,13 +108,6 @@ Partial Public Class PolitikeForm
             Sviraj("IZLAZ")
             Close()
         End If
-    End Sub
-
-    ''' <summary>A double click on the partner list beside the editor makes that partner the policy's partner.</summary>
-    Private Sub GVPartneri_RowClick(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowClickEventArgs) Handles GVPartneri.RowClick
-        If e.Button <> MouseButtons.Left OrElse e.Clicks < 2 OrElse e.RowHandle < 0 Then Exit Sub
-        POL_PARTNER_2.Text = NullToPrazno(GVPartneri.GetRowCellValue(e.RowHandle, col_P_SIFRA))
-        lbnPartner.Text = NullToPrazno(GVPartneri.GetRowCellValue(e.RowHandle, col_P_NAZIV))
     End Sub
 
     ''' <summary>
