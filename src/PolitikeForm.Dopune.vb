@@ -70,4 +70,70 @@ Partial Public Class PolitikeForm
         ceAktivno.Checked = True
     End Sub
 
+    ''' <summary>
+    ''' The policies of this screen's kind (PopulateGrid), the options, the saved layout and the
+    ''' partner list beside the grid (active partners of the cache, myFilterPartneri).
+    ''' </summary>
+    Private Sub PolitikeForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        isLoading = True
+        If MyTitle <> "" Then Me.Text = MyTitle
+        PopulateGrid()
+        PopulateComboOpcije()
+        LoadUserSettings()
+        If classPartneri.cachePartneri IsNot Nothing Then GCPartneri.DataSource = New DataView(classPartneri.cachePartneri, myFilterPartneri, "P_SIFRA", DataViewRowState.CurrentRows)
+        isLockedWindow = False
+        isLoading = False
+    End Sub
+
+    ''' <summary>A new policy in the emptied editor.</summary>
+    Private Sub btnNovi_Click(sender As Object, e As EventArgs) Handles btnNovi.Click
+        ClearFields()
+        LockBasicWindow(True)
+        isNew = True
+        MyID = 0
+        POL_NAZIV_2.Focus()
+    End Sub
+
+    ''' <summary>Leaves the editor without saving.</summary>
+    Private Sub btnOtkazi_Click(sender As Object, e As EventArgs) Handles btnOtkazi.Click
+        Sviraj("OTKAZ")
+        LockBasicWindow(False)
+        ButtonsEnabled()
+    End Sub
+
+    Private Sub btnIzlaz_Click(sender As Object, e As EventArgs) Handles btnIzlaz.Click
+        If isLockedWindow Then
+            btnOtkazi_Click(sender, e)
+        Else
+            Sviraj("IZLAZ")
+            Close()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' A report of the focused policy's action: by its id (PoNazivu False) or by its name, all
+    ''' policies of that name (True), with the policy's warehouse, as the reports take them.
+    ''' </summary>
+    Private Sub PrikaziAkciju(ByVal Izvjestaj As Func(Of String, Integer, DevExpress.XtraReports.UI.XtraReport), ByVal PoNazivu As Boolean)
+        If GView.FocusedRowHandle < 0 Then Exit Sub
+        Dim id As Integer = CInt(GView.GetFocusedRowCellValue(colPolitikaID))
+        Dim skladiste As Integer = 0
+        Dim red As DataRow = classPolitike.cachePolitike.Rows.Find(id)
+        If red IsNot Nothing AndAlso IsNumeric(classPolitike.Prazno2Posto(red("POL_SKLADISTE"))) Then skladiste = CInt(classPolitike.Prazno2Posto(red("POL_SKLADISTE")))
+        Dim alat As New DevExpress.XtraReports.UI.ReportPrintTool(Izvjestaj(If(PoNazivu, NullToPrazno(GView.GetFocusedRowCellValue(colNaziv)), CStr(id)), skladiste), False)
+        alat.ShowRibbonPreview()
+    End Sub
+
+    Private Sub cm_OdlukaAkcija_Click(sender As Object, e As EventArgs) Handles cm_OdlukaAkcija.Click, cm_OdlukaAkcijaNaziv.Click
+        PrikaziAkciju(Function(pol, sklad) New RMAkcijaOdlukaReport(pol, CStr(sklad)), sender Is cm_OdlukaAkcijaNaziv)
+    End Sub
+
+    Private Sub cm_AkcijskeLabele_Click(sender As Object, e As EventArgs) Handles cm_AkcijskeLabele.Click, cm_AkcijskeLabeleNaziv.Click
+        PrikaziAkciju(Function(pol, sklad) New RMLabelePopustReport(sklad, pol), sender Is cm_AkcijskeLabeleNaziv)
+    End Sub
+
+    Private Sub cm_AkcijeLabele2x4_Click(sender As Object, e As EventArgs) Handles cm_AkcijeLabele2x4.Click, cm_AkcijeLabele2x4Naziv.Click
+        PrikaziAkciju(Function(pol, sklad) New RMLabelePopust2x4(sklad, pol), sender Is cm_AkcijeLabele2x4Naziv)
+    End Sub
+
 End Class
