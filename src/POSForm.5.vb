@@ -486,6 +486,7 @@ Partial Public Class POSForm
     Private Sub txtSifra_GotFocus(sender As Object, e As EventArgs) Handles txtSifra.GotFocus
         ' Remembers the code as it was when the field got focus.
         myOLDSifra = NullToPrazno(CType(sender, DevExpress.XtraEditors.TextEdit).EditValue)
+        ZadnjiCtl = sender
         sender.SelectAll()
     End Sub
 

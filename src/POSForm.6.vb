@@ -799,6 +799,7 @@ Partial Public Class POSForm
     Private Sub TEXTKontrole_GotFocus(sender As Object, e As EventArgs) _
         Handles ceCijena2.GotFocus, ceIznos2.GotFocus, ceKolicina.GotFocus, ceKolicina2.GotFocus, cePopust.GotFocus,
             cePopust2.GotFocus, txtKupac.GotFocus, txtRecept.GotFocus
+        ZadnjiCtl = sender
         ' Selecting all on focus means typing replaces the old value.
         sender.SelectAll()
     End Sub
