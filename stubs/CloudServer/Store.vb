@@ -256,6 +256,8 @@ Public Class Store
         End If
         If t Is GetType(DataTable) Then Return pogled.Tables(0)
         If t Is GetType(Byte()) Then Return Zip.Spakuj(pogled)
+        ' The bytes above are always zipped, and the flag that says so (IsZip) tells the caller.
+        If t Is GetType(Boolean) AndAlso ime.IndexOf("zip", StringComparison.OrdinalIgnoreCase) >= 0 Then Return True
         If t Is GetType(Boolean) Then Return vrsta <> VrstaOperacije.Citanje OrElse pogled.Tables(0).Rows.Count > 0
         If t Is GetType(Date) Then Return Date.Now
         If {GetType(Integer), GetType(Long), GetType(Short), GetType(Decimal), GetType(Double), GetType(Single), GetType(Byte)}.Contains(t) Then

@@ -9,6 +9,11 @@ Imports LineWin
 ' which the tests fill.
 Public Class EventTests
 
+    ' The screens read the signed-in user (its id and rights), as after the program's sign-in.
+    Public Sub New()
+        Prijavi()
+    End Sub
+
     Private Shared Sub Raise(ByVal ctl As Control, ByVal onEvent As String, ByVal e As EventArgs)
         GetType(Control).GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, New Object() {e})
     End Sub

@@ -6,6 +6,8 @@ Public Class ResourceTests
 
     <Fact>
     Public Sub EveryFormReportAndUserControlCanBeConstructed()
+        ' Some screens read the signed-in user when they are built, as they do after the program's sign-in.
+        Prijavi()
         Dim asm = GetType(LineWin.colDogadjaji).Assembly
         For Each t In asm.GetTypes()
             If t.IsAbstract OrElse t.IsGenericTypeDefinition OrElse Not GetType(Component).IsAssignableFrom(t) Then Continue For

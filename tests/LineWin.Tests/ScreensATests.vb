@@ -13,6 +13,8 @@ Public Class ScreensATests
 
     Public Sub New()
         Directory.CreateDirectory(folder)
+        ' The screens read the signed-in user (name, rights), as after the program's sign-in.
+        Prijavi()
         gFirmaGUID = Firma
         gAutoLoginKorisnik = "admin"
         gOnlineOffLine = 1
@@ -45,6 +47,13 @@ Public Class ScreensATests
         For Each r In redovi
             dt.Rows.Add(r)
         Next
+        Return dt
+    End Function
+
+    ''' <summary>The partner cache as the program builds it: keyed by P_SIFRA.</summary>
+    Private Shared Function Partneri(ParamArray redovi As Object()()) As DataTable
+        Dim dt = Tabela("Partneri", "P_SIFRA,P_NAZIV,P_AKTIVNO,P_UPOZORENJE", redovi)
+        dt.PrimaryKey = {dt.Columns("P_SIFRA")}
         Return dt
     End Function
 
@@ -233,6 +242,7 @@ Public Class ScreensATests
 
     <Fact>
     Public Sub GKBrzaKarticaFormOpensTheCardOfTheGivenSupplier()
+        classPartneri.cachePartneri = Partneri({"P-1", "Alfa", "1"})
         Start()
         Using f As New GKBrzaKarticaForm
             f.myPosiljalac = "2"
@@ -408,7 +418,7 @@ Public Class ScreensATests
 
     <Fact>
     Public Sub PridruziPartnereObrJedFormSendsTheSelectedPartners()
-        classPartneri.cachePartneri = Tabela("Partneri", "P_SIFRA,P_NAZIV,P_AKTIVNO", {"P-1", "Alfa", "1"}, {"P-2", "Beta", "1"})
+        classPartneri.cachePartneri = Partneri({"P-1", "Alfa", "1"}, {"P-2", "Beta", "1"})
         Start()
         Using f As New PridruziPartnereObrJedForm
             f.myObrJed = "OJ-1"

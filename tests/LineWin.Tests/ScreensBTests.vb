@@ -237,7 +237,8 @@ Public Class ScreensBTests
             oj.Rows.Add("4")
             f.gcObrJed.DataSource = oj
             f.gvObrJed.SelectAll()
-            f.Izvjestaj()
+            ' The service's message ends the report after the request; it is shown once.
+            Assert.Equal(1, ZatvoriPoruke(Sub() f.Izvjestaj()))
             Assert.Equal(Tempuri & "ICloudRMServisi3/Report_PrometFakturaByte", service.LastAction)
             Assert.Contains("<NizSkladista>3,5</NizSkladista>", service.LastBody)
             Assert.Contains("<NizObrJed_PLU>4</NizObrJed_PLU>", service.LastBody)
@@ -323,7 +324,8 @@ Public Class ScreensBTests
     Public Sub BarCodeManagerSendsTheImportedBarcodes()
         Odgovor("Barkodovi_ImportDT", "")
         Using f As New BarCodeManager
-            Assert.Equal("", f.Importuj(Tabela("CSV", "ART_SIFRA", "ART_BARKOD").Tables(0)))
+            ' A table of its own, as Import_CSV_DT reads it from the file.
+            Assert.Equal("", f.Importuj(Tabela("CSV", "ART_SIFRA", "ART_BARKOD").Tables(0).Copy()))
             Assert.Equal(Tempuri & "ICloudRMServisi3/Barkodovi_ImportDT", service.LastAction)
             Assert.Contains("ART_BARKOD2", service.LastBody)
         End Using
