@@ -73,6 +73,7 @@ Public Class Server
     Private Sub Odgovori(ctx As HttpListenerContext)
         Dim envelopeNs = "http://schemas.xmlsoap.org/soap/envelope/"
         Dim tijelo As Byte()
+        Dim status = 200
         Try
             Dim z = Zahtjev.Procitaj(ctx.Request.InputStream, ctx.Request.Headers("SOAPAction"), ctx.Request.ContentType)
             envelopeNs = z.EnvelopeNs
@@ -82,16 +83,20 @@ Public Class Server
             Dim izlaz = If(_signIn.Obradi(op, ulaz), _store.Obradi(op, ulaz))
             Console.WriteLine(op.Contract & "." & op.Name)
             tijelo = Soap.Odgovor(op, envelopeNs, izlaz)
-            ctx.Response.StatusCode = 200
         Catch ex As Exception
             Console.Error.WriteLine("fault: " & ex.ToString())
             tijelo = Soap.Greska(envelopeNs, ex.Message)
-            ctx.Response.StatusCode = 500
+            status = 500
         End Try
-        ctx.Response.ContentType = If(envelopeNs.Contains("2003/05"), "application/soap+xml; charset=utf-8", "text/xml; charset=utf-8")
-        ctx.Response.ContentLength64 = tijelo.Length
-        ctx.Response.OutputStream.Write(tijelo, 0, tijelo.Length)
-        ctx.Response.Close()
+        Try
+            ctx.Response.StatusCode = status
+            ctx.Response.ContentType = If(envelopeNs.Contains("2003/05"), "application/soap+xml; charset=utf-8", "text/xml; charset=utf-8")
+            ctx.Response.ContentLength64 = tijelo.Length
+            ctx.Response.OutputStream.Write(tijelo, 0, tijelo.Length)
+            ctx.Response.Close()
+        Catch ex As ObjectDisposedException When Not _listener.IsListening
+            ' Stopped while answering (a caller's background call): that caller gets no reply.
+        End Try
     End Sub
 
     ''' <summary>The operation's input by parameter name (message contract members count as parameters).</summary>

@@ -12,13 +12,19 @@ Public Module Prijava
     Public Sub Prijavi()
         gFirmaGUID = DemoFirma
         If Not String.IsNullOrEmpty(GetUser.UserID) Then Exit Sub
-        Dim server As New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, Nothing, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
-        server.Start()
+        Dim server = StandInServer()
         Try
             Assert.Equal(2S, AppLogin("admin", "admin123", False, DemoFirma, "-1"))
         Finally
             server.Stop()
         End Try
     End Sub
+
+    ''' <summary>Starts the stand-in cloud server, with no seeded data, on the address of app.config.</summary>
+    Public Function StandInServer() As CloudServer.Server
+        Dim server As New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, Nothing, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+        Return server
+    End Function
 
 End Module

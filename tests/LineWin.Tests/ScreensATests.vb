@@ -57,6 +57,11 @@ Public Class ScreensATests
         Return dt
     End Function
 
+    ''' <summary>One card row as the ledger services give it; the report numbers RBR and runs the balance itself.</summary>
+    Private Shared Function Kartica(ByVal sifra As String) As DataTable
+        Return Tabela("BrzaKartica", "ID,RBR,SIFRA,GRUPA,GRUPA2,DATNALOG,DATDOK,DUG,POT,SAL", {"1", "0", sifra, sifra & " - Alfa", "", "2026-02-01", "2026-02-01", "100", "0", "100"})
+    End Function
+
     Private Shared Function Redovi(ByVal izvor As Object) As Integer
         If TypeOf izvor Is DataView Then Return CType(izvor, DataView).Count
         Return CType(izvor, DataTable).Rows.Count
@@ -219,6 +224,8 @@ Public Class ScreensATests
 
     <Fact>
     Public Sub GKUpitnaSaldoKontaOpensTheGroupCardReportForCustomers()
+        classPartneri.cachePartneri = Partneri({"P-1", "Alfa", "1"})
+        Seed("KarticeIzvjestajBrziByteExt", Kartica("P-1"))
         Start()
         Using f As New GKUpitnaSaldoKonta
             f.myPosiljalac = "1"
@@ -231,6 +238,7 @@ Public Class ScreensATests
 
     <Fact>
     Public Sub GKKarticeRazneFormOpensTheAccountCardsReport()
+        Seed("KarticeIzvjestajBrziByte", Kartica("2110"))
         Start()
         Using f As New GKKarticeRazneForm
             f.txtKonta.Text = "2110"
@@ -243,6 +251,7 @@ Public Class ScreensATests
     <Fact>
     Public Sub GKBrzaKarticaFormOpensTheCardOfTheGivenSupplier()
         classPartneri.cachePartneri = Partneri({"P-1", "Alfa", "1"})
+        Seed("KarticeIzvjestajiBrzi", Kartica("P-1"))
         Start()
         Using f As New GKBrzaKarticaForm
             f.myPosiljalac = "2"
@@ -255,6 +264,7 @@ Public Class ScreensATests
 
     <Fact>
     Public Sub GKUpitnaObrJedOpensTheUnitReport()
+        Seed("GKKarticeIzvjestajObrJed", Kartica("01"))
         Start()
         Using f As New GKUpitnaObrJed
             f.myPosiljalac = "0"

@@ -132,7 +132,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private _focused As Integer = GridControl.InvalidRowHandle
         Private _focusedKey As Object
         Private _pendingFocusEvent As Boolean
-        Private _lastRowCount As Integer = -1
+        Private _lastRowCount As Integer = 0
         Private ReadOnly _selected As New HashSet(Of Object)
         Private ReadOnly _filter As New ViewFilter
         Private _hostCols As New List(Of GridColumn)
