@@ -202,7 +202,10 @@ Public Class ScreensCTests
     <Fact>
     Public Sub MALKorisniciKarticaShowsThePointsOfTheMember()
         Using f As New MALKorisniciKartica
-            f.PopulateGridCallback(ScreensCServer.T("Kontakti", {"KontaktID", "BrojKartice", "Ime", "Prezime"}, {4, "111", "Ana", "Anic"}), "")
+            Dim kontakti = ScreensCServer.T("Kontakti", {"KontaktID", "BrojKartice", "Ime", "Prezime"}, {4, "111", "Ana", "Anic"})
+            ' A saved member, as the service's rows arrive (a row added on the screen has no points yet).
+            kontakti.AcceptChanges()
+            f.PopulateGridCallback(kontakti, "")
             f.GView.FocusedRowHandle = 0
             f.Bodovi()
             Assert.Contains("111", f.lblBodovi.Text)

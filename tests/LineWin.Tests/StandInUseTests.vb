@@ -106,7 +106,7 @@ Public Class StandInUseTests
         pt.PreviewRibbonForm.Close()
     End Sub
 
-    <Fact(Skip:="ImportSifrarnikaExcel is out of the build until Delegates.vb (KnjizenjeDelegat) and modPomocneFunkcije.7.vb (Sviraj) come in with the program's knot")>
+    <Fact>
     Public Sub ExcelImportHandsTheSelectedRowsToItsCaller()
         ' A workbook as an office program writes it (ClosedXML, which the stand-in also reads with).
         Dim xlsx = Path.Combine(Path.GetTempPath(), "sifre" & Guid.NewGuid().ToString("N") & ".xlsx")
@@ -121,24 +121,20 @@ Public Class StandInUseTests
         wb.SaveAs(xlsx)
         wb.Dispose()
 
-        ' ImportSifrarnikaExcel waits for Delegates.vb and modPomocneFunkcije.7.vb (the program's knot); it is reached by name.
-        Dim asm = GetType(ZingPOSQRReport).Assembly
-        Dim f As Object = Activator.CreateInstance(asm.GetType("LineWin.ImportSifrarnikaExcel", True))
         Dim primljeno As DataTable = Nothing
-        Dim primi As Action(Of DataTable) = Sub(t) primljeno = t
-        f.CallBackExcel = [Delegate].CreateDelegate(asm.GetType("LineWin.KnjizenjeDelegat", True), primi.Target, primi.Method)
-        f.Show()
-        Application.DoEvents()
-        Dim excel As Object = f.GetType().GetProperty("ExcelKontrola", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)
-        excel.LoadDocument(xlsx)
-        Application.DoEvents()
-        ' The person extends the selection from A1 to C3 with Shift and the arrow keys, and clicks the save button.
-        Dim grid = CType(CType(excel, Control).Controls.OfType(Of DataGridView)().First(), DataGridView)
-        For Each k In {Keys.Right, Keys.Right, Keys.Down, Keys.Down}
-            GetType(DataGridView).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {New KeyEventArgs(k Or Keys.Shift)})
-        Next
-        f.GetType().GetProperty("btnSnimi", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f).PerformClick()
-        f.Close()
+        Using f As New ImportSifrarnikaExcel With {.CallBackExcel = Sub(t) primljeno = t}
+            f.Show()
+            Application.DoEvents()
+            f.ExcelKontrola.LoadDocument(xlsx)
+            Application.DoEvents()
+            ' The person extends the selection from A1 to C3 with Shift and the arrow keys, and clicks the save button.
+            Dim grid = f.ExcelKontrola.Controls.OfType(Of DataGridView)().First()
+            For Each k In {Keys.Right, Keys.Right, Keys.Down, Keys.Down}
+                GetType(DataGridView).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {New KeyEventArgs(k Or Keys.Shift)})
+            Next
+            f.btnSnimi.PerformClick()
+            f.Close()
+        End Using
         File.Delete(xlsx)
 
         Assert.Equal("ExportPodataka", primljeno.TableName)
