@@ -1,8 +1,9 @@
 ' Mono 6.8's HttpWebRequest awaits its socket writes without leaving the caller's SynchronizationContext, so now and
 ' then the rest of a request is posted to the calling thread. A service call made on the UI thread waits on that
 ' very thread, and the call hung until its SendTimeout. This endpoint behavior, named in app.config for every client
-' endpoint, takes the context off the thread while a call is under way and gives it back with the reply.
-' On the .NET Framework the request never comes back to the context, so the behavior changes nothing there.
+' endpoint, takes the context off the thread while a call is under way and gives it back with the reply. A call that
+' fails gives no reply; Windows Forms puts its context back with the next control built on the thread (the message
+' that tells of the failure, as a rule).
 Option Strict Off
 Option Explicit On
 
