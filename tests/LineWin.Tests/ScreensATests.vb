@@ -13,6 +13,8 @@ Public Class ScreensATests
 
     Public Sub New()
         Directory.CreateDirectory(folder)
+        ' The screens read the signed-in user (name, rights), as after the program's sign-in.
+        Prijavi()
         gFirmaGUID = Firma
         gAutoLoginKorisnik = "admin"
         gOnlineOffLine = 1
@@ -46,6 +48,18 @@ Public Class ScreensATests
             dt.Rows.Add(r)
         Next
         Return dt
+    End Function
+
+    ''' <summary>The partner cache as the program builds it: keyed by P_SIFRA.</summary>
+    Private Shared Function Partneri(ParamArray redovi As Object()()) As DataTable
+        Dim dt = Tabela("Partneri", "P_SIFRA,P_NAZIV,P_AKTIVNO,P_UPOZORENJE", redovi)
+        dt.PrimaryKey = {dt.Columns("P_SIFRA")}
+        Return dt
+    End Function
+
+    ''' <summary>One card row as the ledger services give it; the report numbers RBR and runs the balance itself.</summary>
+    Private Shared Function Kartica(ByVal sifra As String) As DataTable
+        Return Tabela("BrzaKartica", "ID,RBR,SIFRA,GRUPA,GRUPA2,DATNALOG,DATDOK,DUG,POT,SAL", {"1", "0", sifra, sifra & " - Alfa", "", "2026-02-01", "2026-02-01", "100", "0", "100"})
     End Function
 
     Private Shared Function Redovi(ByVal izvor As Object) As Integer
@@ -210,6 +224,8 @@ Public Class ScreensATests
 
     <Fact>
     Public Sub GKUpitnaSaldoKontaOpensTheGroupCardReportForCustomers()
+        classPartneri.cachePartneri = Partneri({"P-1", "Alfa", "1"})
+        Seed("KarticeIzvjestajBrziByteExt", Kartica("P-1"))
         Start()
         Using f As New GKUpitnaSaldoKonta
             f.myPosiljalac = "1"
@@ -222,6 +238,7 @@ Public Class ScreensATests
 
     <Fact>
     Public Sub GKKarticeRazneFormOpensTheAccountCardsReport()
+        Seed("KarticeIzvjestajBrziByte", Kartica("2110"))
         Start()
         Using f As New GKKarticeRazneForm
             f.txtKonta.Text = "2110"
@@ -233,6 +250,8 @@ Public Class ScreensATests
 
     <Fact>
     Public Sub GKBrzaKarticaFormOpensTheCardOfTheGivenSupplier()
+        classPartneri.cachePartneri = Partneri({"P-1", "Alfa", "1"})
+        Seed("KarticeIzvjestajiBrzi", Kartica("P-1"))
         Start()
         Using f As New GKBrzaKarticaForm
             f.myPosiljalac = "2"
@@ -245,6 +264,7 @@ Public Class ScreensATests
 
     <Fact>
     Public Sub GKUpitnaObrJedOpensTheUnitReport()
+        Seed("GKKarticeIzvjestajObrJed", Kartica("01"))
         Start()
         Using f As New GKUpitnaObrJed
             f.myPosiljalac = "0"
@@ -408,7 +428,7 @@ Public Class ScreensATests
 
     <Fact>
     Public Sub PridruziPartnereObrJedFormSendsTheSelectedPartners()
-        classPartneri.cachePartneri = Tabela("Partneri", "P_SIFRA,P_NAZIV,P_AKTIVNO", {"P-1", "Alfa", "1"}, {"P-2", "Beta", "1"})
+        classPartneri.cachePartneri = Partneri({"P-1", "Alfa", "1"}, {"P-2", "Beta", "1"})
         Start()
         Using f As New PridruziPartnereObrJedForm
             f.myObrJed = "OJ-1"
