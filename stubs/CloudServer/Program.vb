@@ -39,6 +39,8 @@ Public Class Server
         Dim kripto = Function(ime As String) pomocne?.GetMethod(ime, BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic)
         _contracts = New Contracts(program)
         _store = New Store()
+        ' The schemas of the code lists, which the real server gives even with nothing stored.
+        _store.Seed(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "seed"))
         If seed IsNot Nothing Then _store.Seed(seed)
         _signIn = New SignIn(users, kripto("EncryptString"), kripto("DecryptString"))
         _listener.Prefixes.Add("http://127.0.0.1:" & port & "/")
@@ -89,6 +91,8 @@ Public Class Server
             ctx.Response.StatusCode = 500
         End Try
         ctx.Response.ContentType = If(envelopeNs.Contains("2003/05"), "application/soap+xml; charset=utf-8", "text/xml; charset=utf-8")
+        ' Each answer closes its connection: Mono's client at times waits a minute on a kept-alive one.
+        ctx.Response.KeepAlive = False
         ctx.Response.ContentLength64 = tijelo.Length
         ctx.Response.OutputStream.Write(tijelo, 0, tijelo.Length)
         ctx.Response.Close()

@@ -84,6 +84,13 @@ Namespace DevExpress.XtraBars.Ribbon
     Public Class RibbonPageCollection
         Inherits System.Collections.ObjectModel.Collection(Of RibbonPage)
 
+        ' The page with the given text (the program finds its pages by their captions).
+        Default Public Overloads ReadOnly Property Item(text As String) As RibbonPage
+            Get
+                Return Me.FirstOrDefault(Function(p) p.Text = text)
+            End Get
+        End Property
+
         Public Sub AddRange(pages As RibbonPage())
             For Each p In pages
                 Add(p)
