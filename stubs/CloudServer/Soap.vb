@@ -69,7 +69,13 @@ Public Module Soap
     End Function
 
     Public Sub Pisi(w As XmlWriter, ime As String, ns As String, t As Type, vrijednost As Object, xmlFormat As Boolean)
-        If xmlFormat Then
+        If t Is GetType(Stream) Then
+            ' A streamed body member: the file's bytes as the element's base64 content.
+            Dim bajtovi = If(vrijednost Is Nothing, New Byte() {}, CType(vrijednost, MemoryStream).ToArray())
+            w.WriteStartElement(ime, ns)
+            w.WriteBase64(bajtovi, 0, bajtovi.Length)
+            w.WriteEndElement()
+        ElseIf xmlFormat Then
             Dim xs = Serializer(t, ime, ns)
             xs.Serialize(w, vrijednost)
         Else

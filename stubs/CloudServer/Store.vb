@@ -22,6 +22,8 @@ Public Class Store
     Private ReadOnly _podaci As New Dictionary(Of String, Dictionary(Of String, DataSet))(StringComparer.OrdinalIgnoreCase)
     Private ReadOnly _brojaci As New Dictionary(Of String, Integer)(StringComparer.OrdinalIgnoreCase)
     Private ReadOnly _lock As New Object()
+    ' company|SubFolder/FileName -> the bytes of an uploaded document
+    Private ReadOnly _dokumenti As New Dictionary(Of String, Byte())(StringComparer.OrdinalIgnoreCase)
 
     ''' <summary>Seeds families from DataSet XML files: FOLDER\Family.xml for every company, FOLDER\company\Family.xml for one.</summary>
     Public Sub Seed(folder As String)
@@ -80,6 +82,18 @@ Public Class Store
 
     ''' <summary>Answers one operation: values holds its input by parameter name; the answer holds the Result under "" and the ByRef values by name.</summary>
     Public Function Obradi(op As Operacija, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        ' Documents are files, not DataSets: a download gives back the bytes of an upload, or nothing.
+        If op.Name.StartsWith("UploadDocument") Then
+            SyncLock _lock
+                _dokumenti(ulaz("Firma") & "|" & ulaz("SubFolder") & "/" & ulaz("FileName")) = CType(ulaz("Doc"), Byte())
+            End SyncLock
+        ElseIf op.Name = "DownloadDocument" Then
+            Dim doc As Byte() = Nothing
+            SyncLock _lock
+                _dokumenti.TryGetValue(ulaz("Firma") & "|" & ulaz("PointerFileName"), doc)
+            End SyncLock
+            Return New Dictionary(Of String, Object) From {{"", doc}, {"sMessage", ""}}
+        End If
         Dim porodica As String = Nothing
         Dim vrsta = Razlozi(op.Name, porodica)
         Dim firma = ulaz.Where(Function(p) p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) >= 0 AndAlso TypeOf p.Value Is String).Select(Function(p) CStr(p.Value)).FirstOrDefault()
@@ -256,6 +270,7 @@ Public Class Store
         End If
         If t Is GetType(DataTable) Then Return pogled.Tables(0)
         If t Is GetType(Byte()) Then Return Zip.Spakuj(pogled)
+        If t Is GetType(Stream) Then Return New MemoryStream(Zip.Spakuj(pogled))
         If t Is GetType(Boolean) Then Return vrsta <> VrstaOperacije.Citanje OrElse pogled.Tables(0).Rows.Count > 0
         If t Is GetType(Date) Then Return Date.Now
         If {GetType(Integer), GetType(Long), GetType(Short), GetType(Decimal), GetType(Double), GetType(Single), GetType(Byte)}.Contains(t) Then

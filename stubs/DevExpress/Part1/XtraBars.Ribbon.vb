@@ -53,6 +53,13 @@ Namespace DevExpress.XtraBars.Ribbon
     Public Class RibbonPageGroupCollection
         Inherits System.Collections.ObjectModel.Collection(Of RibbonPageGroup)
 
+        ' The group with the given name (the program finds its groups by their names).
+        Default Public Overloads ReadOnly Property Item(name As String) As RibbonPageGroup
+            Get
+                Return Me.FirstOrDefault(Function(g) g.Name = name)
+            End Get
+        End Property
+
         Public Sub AddRange(groups As RibbonPageGroup())
             For Each g In groups
                 Add(g)
