@@ -1,8 +1,9 @@
 #!/usr/bin/env bash
-# Builds and starts the stand-in cloud server, then LineWin (under Xvfb when there is no display).
+# Builds LineWin and the stand-in cloud server, starts the server, then LineWin (under Xvfb when there is no display).
 # Arguments go to the server, e.g. ./start.sh --seed FOLDER
 set -euo pipefail
 cd "$(dirname "$0")"
+dotnet build src/LineWin.vbproj -nologo -v q -clp:NoSummary
 dotnet build stubs/CloudServer/CloudServer.vbproj -nologo -v q -clp:NoSummary
 mono stubs/CloudServer/bin/Debug/CloudServer.exe "$@" &
 server=$!
