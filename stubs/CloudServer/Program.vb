@@ -76,7 +76,11 @@ Public Class Server
         Dim envelopeNs = "http://schemas.xmlsoap.org/soap/envelope/"
         Dim tijelo As Byte()
         Try
-            Dim z = Zahtjev.Procitaj(ctx.Request.InputStream, ctx.Request.Headers("SOAPAction"), ctx.Request.ContentType)
+            ' The whole request is read before the answer, so that no unread bytes are left on the connection.
+            Dim ulazniTok As New MemoryStream()
+            ctx.Request.InputStream.CopyTo(ulazniTok)
+            ulazniTok.Position = 0
+            Dim z = Zahtjev.Procitaj(ulazniTok, ctx.Request.Headers("SOAPAction"), ctx.Request.ContentType)
             envelopeNs = z.EnvelopeNs
             Dim op = _contracts.Nadji(z.Action)
             If op Is Nothing Then Throw New InvalidOperationException("No contract of the program has the action " & z.Action)
