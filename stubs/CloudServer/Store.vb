@@ -15,7 +15,7 @@ End Enum
 Public Class Store
 
     Private Shared ReadOnly Brisanja As String() = {"Obrisi", "Brisi", "Delete", "Remove", "Izbrisi"}
-    Private Shared ReadOnly Snimanja As String() = {"Snimi", "Save", "Insert", "Update", "Izmjeni", "Dodaj", "Add", "Set", "Upisi", "Kreiraj", "Create", "Spremi"}
+    Private Shared ReadOnly Snimanja As String() = {"Snimi", "Save", "Insert", "Update", "Izmjeni", "Dodaj", "Add", "Set", "Upisi", "Kreiraj", "Create", "Spremi", "Razmjena"}
     Private Shared ReadOnly Citanja As String() = {"Get", "Load", "Refresh", "Grid", "Lista", "Populate", "Popis", "Read", "Ucitaj", "Vrati", "Prikazi", "Show", "Daj", "Select"}
 
     ' company -> family -> kept data
@@ -273,6 +273,8 @@ Public Class Store
         If t Is GetType(Stream) Then Return New MemoryStream(Zip.Spakuj(pogled))
         If t Is GetType(Boolean) Then Return vrsta <> VrstaOperacije.Citanje OrElse pogled.Tables(0).Rows.Count > 0
         If t Is GetType(Date) Then Return Date.Now
+        ' The status of an exchange (RazmjenaRM's iRazmjenjeno) is 1: exchanged.
+        If ime = "iRazmjenjeno" Then Return 1
         If {GetType(Integer), GetType(Long), GetType(Short), GetType(Decimal), GetType(Double), GetType(Single), GetType(Byte)}.Contains(t) Then
             ' A save gives the id of the row it kept, a read or a delete the number of rows that it names.
             Dim broj As Object = If(vrsta = VrstaOperacije.Snimanje AndAlso id IsNot Nothing AndAlso IsNumeric(id.GetType()), id, pogled.Tables(0).Rows.Count)
