@@ -3,6 +3,15 @@
 Partial Public Class MainForm
 
     ''' <summary>
+    ''' Under Mono a service call made on the UI thread at times waits out its whole timeout: the web
+    ''' request posts its completion to the UI thread's synchronization context, which is the thread
+    ''' that waits. The main window's thread therefore runs without a Windows Forms context.
+    ''' </summary>
+    Shared Sub New()
+        WindowsFormsSynchronizationContext.AutoInstall = False
+    End Sub
+
+    ''' <summary>
     ''' The shops' promotions (tblSkladAkcije, the first column the key), kept beside the other shop
     ''' caches that the refresh loads and clears.
     ''' </summary>
