@@ -76,11 +76,7 @@ Public Class Server
         Dim envelopeNs = "http://schemas.xmlsoap.org/soap/envelope/"
         Dim tijelo As Byte()
         Try
-            ' The whole request is read before the answer, so that no unread bytes are left on the connection.
-            Dim ulazniTok As New MemoryStream()
-            ctx.Request.InputStream.CopyTo(ulazniTok)
-            ulazniTok.Position = 0
-            Dim z = Zahtjev.Procitaj(ulazniTok, ctx.Request.Headers("SOAPAction"), ctx.Request.ContentType)
+            Dim z = Zahtjev.Procitaj(ctx.Request.InputStream, ctx.Request.Headers("SOAPAction"), ctx.Request.ContentType)
             envelopeNs = z.EnvelopeNs
             Dim op = _contracts.Nadji(z.Action)
             If op Is Nothing Then Throw New InvalidOperationException("No contract of the program has the action " & z.Action)
@@ -95,8 +91,6 @@ Public Class Server
             ctx.Response.StatusCode = 500
         End Try
         ctx.Response.ContentType = If(envelopeNs.Contains("2003/05"), "application/soap+xml; charset=utf-8", "text/xml; charset=utf-8")
-        ' Each answer closes its connection: Mono's client at times waits a minute on a kept-alive one.
-        ctx.Response.KeepAlive = False
         ctx.Response.ContentLength64 = tijelo.Length
         ctx.Response.OutputStream.Write(tijelo, 0, tijelo.Length)
         ctx.Response.Close()
