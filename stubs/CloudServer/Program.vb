@@ -39,6 +39,8 @@ Public Class Server
         Dim kripto = Function(ime As String) pomocne?.GetMethod(ime, BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic)
         _contracts = New Contracts(program)
         _store = New Store()
+        ' The schemas of the code lists, which the real server gives even with nothing stored.
+        _store.Seed(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "seed"))
         If seed IsNot Nothing Then _store.Seed(seed)
         _signIn = New SignIn(users, kripto("EncryptString"), kripto("DecryptString"))
         _listener.Prefixes.Add("http://127.0.0.1:" & port & "/")

@@ -53,6 +53,13 @@ Namespace DevExpress.XtraBars.Ribbon
     Public Class RibbonPageGroupCollection
         Inherits System.Collections.ObjectModel.Collection(Of RibbonPageGroup)
 
+        ' The group with the given name (the program finds its groups by their names).
+        Default Public Overloads ReadOnly Property Item(name As String) As RibbonPageGroup
+            Get
+                Return Me.FirstOrDefault(Function(g) g.Name = name)
+            End Get
+        End Property
+
         Public Sub AddRange(groups As RibbonPageGroup())
             For Each g In groups
                 Add(g)
@@ -83,6 +90,13 @@ Namespace DevExpress.XtraBars.Ribbon
 
     Public Class RibbonPageCollection
         Inherits System.Collections.ObjectModel.Collection(Of RibbonPage)
+
+        ' The page with the given text (the program finds its pages by their captions).
+        Default Public Overloads ReadOnly Property Item(text As String) As RibbonPage
+            Get
+                Return Me.FirstOrDefault(Function(p) p.Text = text)
+            End Get
+        End Property
 
         Public Sub AddRange(pages As RibbonPage())
             For Each p In pages
