@@ -8,10 +8,19 @@ Imports LineWin
 ' does, and checks what the screen's handler gives back. The look-ups read the program's caches,
 ' which the tests fill.
 Public Class EventTests
+    Implements IDisposable
 
-    ' The screens read the signed-in user (its id and rights), as after the program's sign-in.
+    Private ReadOnly server As CloudServer.Server
+
+    ' The screens read the signed-in user (its id and rights), as after the program's sign-in, and some load their
+    ' lists from the cloud services while they are built, so the stand-in server runs while a test does.
     Public Sub New()
         Prijavi()
+        server = StandInServer()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        server.Stop()
     End Sub
 
     Private Shared Sub Raise(ByVal ctl As Control, ByVal onEvent As String, ByVal e As EventArgs)
