@@ -7,8 +7,16 @@ Imports DevExpress.XtraReports.UI
 Public Class ALVirmaniReport
 
     Public Sub New(ByVal NizVirmana As String)
+        Me.New(NizVirmana, True)
+    End Sub
+
+    ''' <summary>
+    ''' SaNazivima False prints only the values, for a pre-printed form: no field names, no firm header.
+    ''' </summary>
+    Protected Sub New(ByVal NizVirmana As String, ByVal SaNazivima As Boolean)
         MyBase.New()
         InitializeComponent()
+        ReportHeader.Visible = SaNazivima
 
         Dim ds As DataSet = Nothing
         Dim sMessage As String = String.Empty
@@ -21,7 +29,7 @@ Public Class ALVirmaniReport
             ds = Proxy.Virmani_Print(gFirmaGUID, NizVirmana, sMessage)
             Proxy.Close()
         Catch ex As Exception
-            GlobalServiceMessage("ALVirmaniReport", ex.ToString)
+            GlobalServiceMessage(Me.GetType.Name, ex.ToString)
         Finally
             SetHourGlass(False)
         End Try
@@ -33,7 +41,7 @@ Public Class ALVirmaniReport
         ' One payment order per page: a caption and its bound value for every column.
         Dim y As Single = 0
         For Each c As DataColumn In dt.Columns
-            Detail.Controls.Add(New XRLabel With {.Text = c.ColumnName, .LocationFloat = New DevExpress.Utils.PointFloat(0, y), .SizeF = New SizeF(200, 20),
+            If SaNazivima Then Detail.Controls.Add(New XRLabel With {.Text = c.ColumnName, .LocationFloat = New DevExpress.Utils.PointFloat(0, y), .SizeF = New SizeF(200, 20),
                                                   .Font = New Font("Tahoma", 8.0!, FontStyle.Bold)})
             Dim polje As New XRLabel With {.LocationFloat = New DevExpress.Utils.PointFloat(210, y), .SizeF = New SizeF(440, 20), .Font = New Font("Tahoma", 9.0!)}
             If c.DataType Is GetType(Decimal) OrElse c.DataType Is GetType(Double) Then
