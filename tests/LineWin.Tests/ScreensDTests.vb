@@ -326,6 +326,9 @@ Public Class ScreensDTests
             While uc.Pivot.DataSource Is Nothing AndAlso Now < kraj
                 Threading.Thread.Sleep(50)
             End While
+            ' The answer's callback runs on a pool thread here and is still drawing the pivot when DataSource is set;
+            ' the control is disposed only after it is done.
+            Threading.Thread.Sleep(1000)
             Dim dt = CType(uc.Pivot.DataSource, DataTable)
             Assert.Equal(1, dt.Rows.Count)
             Assert.Equal("Dobavljac d.o.o.", dt.Rows(0)("Partner"))
