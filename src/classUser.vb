@@ -343,7 +343,7 @@ Public Class classUser
         Using xws As New LineWin.lorneTra.Cloud.Korisnici.CloudKorisniciClient
             xws.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
             xws.ClientCredentials.UserName.Password = gAutoLoginPassword
-            xws.Endpoint.Address = New System.ServiceModel.EndpointAddress("https://cloud.example/ba/CloudKorisnici.svc")
+            xws.Endpoint.Address = New System.ServiceModel.EndpointAddress(GetManagementURI("CloudKorisnici"))
 
             Dim myDS As New DataSet
             Dim dt1 As New DataTable

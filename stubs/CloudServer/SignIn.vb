@@ -88,6 +88,20 @@ Public Class SignIn
                     For Each r In masine.Rows.Cast(Of DataRow)().Where(Function(x) imena.Contains(CStr(x("UserName")), StringComparer.OrdinalIgnoreCase)).ToList()
                         masine.Rows.Remove(r)
                     Next
+                Case "SAveUserParcijalno"
+                    ' The user's own settings (LicnePostavkeForm): each column X of the sent row goes to the user's US_X, which the next sign-in reads.
+                    Dim poslano = TryCast(ulaz("userDS"), DataSet)
+                    Dim korisnici = _korisnici.Tables("User")
+                    If poslano IsNot Nothing AndAlso poslano.Tables.Count > 0 Then
+                        For Each r As DataRow In poslano.Tables(0).Rows
+                            Dim red = korisnici.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) String.Equals(CStr(x("USERID")), Convert.ToString(r("UserID")), StringComparison.OrdinalIgnoreCase))
+                            If red Is Nothing Then Continue For
+                            For Each c As DataColumn In poslano.Tables(0).Columns
+                                If korisnici.Columns.Contains("US_" & c.ColumnName) AndAlso Not IsDBNull(r(c)) Then red("US_" & c.ColumnName) = Convert.ToString(r(c)).ToLowerInvariant()
+                            Next
+                        Next
+                    End If
+                    izlaz("sMessage") = ""
                 Case "ShowUserCompanies", "PopisFirmiZaServis"
                     ' The companies of the file: of one user (those where it has rights) or all of them.
                     Dim red = Korisnik(u("forUser"))

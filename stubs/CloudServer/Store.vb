@@ -16,7 +16,7 @@ Public Class Store
 
     Private Shared ReadOnly Brisanja As String() = {"Obrisi", "Brisi", "Delete", "Remove", "Izbrisi"}
     Private Shared ReadOnly Snimanja As String() = {"Snimi", "Save", "Insert", "Update", "Izmjeni", "Dodaj", "Add", "Set", "Upisi", "Kreiraj", "Create", "Spremi", "Razmjena"}
-    Private Shared ReadOnly Citanja As String() = {"Get", "Load", "Refresh", "Grid", "Lista", "Populate", "Popis", "Read", "Ucitaj", "Vrati", "Prikazi", "Show", "Daj", "Select"}
+    Private Shared ReadOnly Citanja As String() = {"Get", "Load", "Refresh", "Grid", "Lista", "Populate", "Popis", "Read", "Ucitaj", "Vrati", "Prikazi", "Show", "Daj", "Select", "List"}
 
     ' company -> family -> kept data
     Private ReadOnly _podaci As New Dictionary(Of String, Dictionary(Of String, DataSet))(StringComparer.OrdinalIgnoreCase)
@@ -98,6 +98,10 @@ Public Class Store
         Dim vrsta = Razlozi(op.Name, porodica)
         Dim firma = ulaz.Where(Function(p) p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) >= 0 AndAlso TypeOf p.Value Is String).Select(Function(p) CStr(p.Value)).FirstOrDefault()
         If firma Is Nothing Then firma = ""
+        ' The ledger's lines (CloudGK): SnimiStavku keeps them, PopulateGrid reads the same family, and
+        ' PopulateTreeListView gives their orders (one row per type, number and year).
+        If op.Contract = "ICloudGK" AndAlso {"SnimiStavku", "PopulateGrid"}.Contains(op.Name) Then porodica = "GKStavke"
+        If op.Contract = "ICloudGK" AndAlso op.Name = "PopulateTreeListView" Then Return Nalozi(firma)
         ' The values sent (not the ByRef ones, which come back): scalars filter a read or a delete, and a save of scalars alone keeps them.
         Dim povratni = op.Params.Where(Function(p) p.IsByRef).Select(Function(p) p.Name).ToList()
         Dim skalari = ulaz.Where(Function(p) Not povratni.Contains(p.Key) AndAlso p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) < 0 AndAlso p.Value IsNot Nothing AndAlso (TypeOf p.Value Is String OrElse p.Value.GetType().IsPrimitive OrElse TypeOf p.Value Is Decimal OrElse TypeOf p.Value Is Guid)).ToList()
@@ -118,6 +122,19 @@ Public Class Store
                     red.Rows.Add(red.Columns.Cast(Of DataColumn)().Select(Function(c) ulaz(c.ColumnName)).ToArray())
                     podaci.Add(red)
                 End If
+                ' A save of one data-contract object (e.g. Snimi_MojaFirma's classMojaFirma) keeps its simple properties
+                ' as the family's one row, in place of the row kept before.
+                For Each o In ulaz.Values.Where(Function(v) v IsNot Nothing AndAlso v.GetType().GetCustomAttribute(Of Runtime.Serialization.DataContractAttribute)() IsNot Nothing)
+                    Dim svojstva = o.GetType().GetProperties().Where(Function(p) p.CanRead AndAlso p.GetIndexParameters().Length = 0 AndAlso (p.PropertyType.IsPrimitive OrElse {GetType(String), GetType(Decimal), GetType(Date)}.Contains(p.PropertyType))).ToList()
+                    Dim t As New DataTable(porodica)
+                    For Each p In svojstva
+                        t.Columns.Add(p.Name, p.PropertyType)
+                    Next
+                    t.Rows.Add(svojstva.Select(Function(p) If(p.GetValue(o), DBNull.Value)).ToArray())
+                    Dim staro = Kept(firma, porodica, True)
+                    If staro.Tables.Contains(porodica) Then staro.Tables(porodica).Rows.Clear()
+                    podaci.Add(t)
+                Next
             End If
             If podaci.Count > 0 AndAlso vrsta <> VrstaOperacije.Brisanje Then
                 Dim kljuc = firma & "|" & porodica
@@ -159,6 +176,26 @@ Public Class Store
             Next
         End SyncLock
         Return izlaz
+    End Function
+
+    ''' <summary>The ledger's orders: one row per order type, number and year of the kept lines.</summary>
+    Private Function Nalozi(firma As String) As Dictionary(Of String, Object)
+        Dim t As New DataTable("Nalozi")
+        t.Columns.Add("GKM_VN") : t.Columns.Add("GKM_NALOG") : t.Columns.Add("GKM_DATNALOG", GetType(Date)) : t.Columns.Add("GKM_GODINA", GetType(Short))
+        SyncLock _lock
+            Dim ds = Kept(firma, "GKStavke", False)
+            If ds IsNot Nothing AndAlso ds.Tables.Count > 0 Then
+                For Each r As DataRow In ds.Tables(0).Rows
+                    Dim godina = CShort(CDate(r("GKM_DATNALOG")).Year)
+                    If t.Select(String.Format("GKM_VN = '{0}' AND GKM_NALOG = '{1}' AND GKM_GODINA = {2}", r("GKM_VN"), r("GKM_NALOG"), godina)).Length = 0 Then
+                        t.Rows.Add(r("GKM_VN"), r("GKM_NALOG"), r("GKM_DATNALOG"), godina)
+                    End If
+                Next
+            End If
+        End SyncLock
+        Dim odgovor As New DataSet("Nalozi")
+        odgovor.Tables.Add(t)
+        Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
     End Function
 
     Private Shared Function Kljuc(ds As DataSet, poKljucu As Boolean) As String

@@ -179,7 +179,7 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property ButtonGroupsVertAlign As VertAlignment
         Public Property DrawGroupCaptions As DefaultBoolean
         Public Property OptionsMenuMinWidth As Integer
-        Public Property ShowApplicationButton As DefaultBoolean
+        Public Property ShowApplicationButton As DefaultBoolean = DefaultBoolean.True
         Public Property ShowPageHeadersMode As ShowPageHeadersMode
         Public Property ShowToolbarCustomizeItem As Boolean
         Public Property StatusBar As RibbonStatusBar
