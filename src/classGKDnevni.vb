@@ -52,6 +52,12 @@ Partial Public Class classGKDnevni
             .Columns.Add("GKM_DDC", Type.GetType("System.String"))
             .Columns.Add("GKM_KNJIZENO", Type.GetType("System.Boolean"))
             .Columns.Add("GKM_DATUM_VRIJEME", Type.GetType("System.DateTime"))
+            ' The names the lines show beside their codes, which GKSingleForm writes into a new line.
+            .Columns.Add("K_OPISKONTA", Type.GetType("System.String"))
+            .Columns.Add("ObrJedNaziv", Type.GetType("System.String"))
+            .Columns.Add("PARTNER", Type.GetType("System.String"))
+            .Columns.Add("PROTUKONTO", Type.GetType("System.String"))
+            .Columns.Add("K_TIPKONTA", Type.GetType("System.String"))
             .PrimaryKey = New DataColumn() {.Columns("GKM_ID")}
         End With
     End Sub

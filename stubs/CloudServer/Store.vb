@@ -101,7 +101,12 @@ Public Class Store
         ' The ledger's lines (CloudGK): SnimiStavku keeps them, PopulateGrid reads the same family, and
         ' PopulateTreeListView gives their orders (one row per type, number and year).
         If op.Contract = "ICloudGK" AndAlso {"SnimiStavku", "PopulateGrid"}.Contains(op.Name) Then porodica = "GKStavke"
-        If op.Contract = "ICloudGK" AndAlso op.Name = "PopulateTreeListView" Then Return Nalozi(firma)
+        If op.Contract = "ICloudGK" AndAlso op.Name = "PopulateTreeListView" Then Return Nalozi(firma, "GKM_")
+        If op.Contract = "ICloudGK" AndAlso op.Name = "PopulateGridNaloga" Then Return Nalozi(firma, "")
+        If op.Contract = "ICloudGK" AndAlso op.Name = "PopulateGridPovratNaloga" Then Return Nalozi(firma, "GKM_")
+        If op.Contract = "ICloudGK" AndAlso op.Name = "BrisiNalog" Then Return BrisiNalog(firma, Convert.ToString(ulaz("VN")), Convert.ToString(ulaz("Nalog")), CInt(ulaz("Godina")))
+        If op.Contract = "ICloudGK" AndAlso op.Name = "GK_SS_NaloziReport_Byte" Then Return StavkeNaloga(firma, Convert.ToString(ulaz("xNalozi")))
+        If op.Contract = "ICloudGK" AndAlso op.Name = "GKPrometSvega" Then Return Promet(firma, CInt(ulaz("iVrsta")))
         ' The values sent (not the ByRef ones, which come back): scalars filter a read or a delete, and a save of scalars alone keeps them.
         Dim povratni = op.Params.Where(Function(p) p.IsByRef).Select(Function(p) p.Name).ToList()
         Dim skalari = ulaz.Where(Function(p) Not povratni.Contains(p.Key) AndAlso p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) < 0 AndAlso p.Value IsNot Nothing AndAlso (TypeOf p.Value Is String OrElse p.Value.GetType().IsPrimitive OrElse TypeOf p.Value Is Decimal OrElse TypeOf p.Value Is Guid)).ToList()
@@ -132,7 +137,7 @@ Public Class Store
                     Next
                     t.Rows.Add(svojstva.Select(Function(p) If(p.GetValue(o), DBNull.Value)).ToArray())
                     Dim staro = Kept(firma, porodica, True)
-                    If staro.Tables.Contains(porodica) Then staro.Tables(porodica).Rows.Clear()
+                    If staro.Tables.Contains(porodica) Then staro.Tables.Remove(porodica)
                     podaci.Add(t)
                 Next
             End If
@@ -178,22 +183,78 @@ Public Class Store
         Return izlaz
     End Function
 
-    ''' <summary>The ledger's orders: one row per order type, number and year of the kept lines.</summary>
-    Private Function Nalozi(firma As String) As Dictionary(Of String, Object)
+    ''' <summary>The ledger's orders: one row per order type, number and year of the kept lines (columns VN ... with the given prefix).</summary>
+    Private Function Nalozi(firma As String, prefiks As String) As Dictionary(Of String, Object)
         Dim t As New DataTable("Nalozi")
-        t.Columns.Add("GKM_VN") : t.Columns.Add("GKM_NALOG") : t.Columns.Add("GKM_DATNALOG", GetType(Date)) : t.Columns.Add("GKM_GODINA", GetType(Short))
+        t.Columns.Add(prefiks & "VN") : t.Columns.Add(prefiks & "NALOG") : t.Columns.Add(prefiks & "DATNALOG", GetType(Date)) : t.Columns.Add(prefiks & "GODINA", GetType(Short))
         SyncLock _lock
             Dim ds = Kept(firma, "GKStavke", False)
             If ds IsNot Nothing AndAlso ds.Tables.Count > 0 Then
                 For Each r As DataRow In ds.Tables(0).Rows
                     Dim godina = CShort(CDate(r("GKM_DATNALOG")).Year)
-                    If t.Select(String.Format("GKM_VN = '{0}' AND GKM_NALOG = '{1}' AND GKM_GODINA = {2}", r("GKM_VN"), r("GKM_NALOG"), godina)).Length = 0 Then
+                    If t.Select(String.Format("{0}VN = '{1}' AND {0}NALOG = '{2}' AND {0}GODINA = {3}", prefiks, r("GKM_VN"), r("GKM_NALOG"), godina)).Length = 0 Then
                         t.Rows.Add(r("GKM_VN"), r("GKM_NALOG"), r("GKM_DATNALOG"), godina)
                     End If
                 Next
             End If
         End SyncLock
         Dim odgovor As New DataSet("Nalozi")
+        odgovor.Tables.Add(t)
+        Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
+    End Function
+
+    ''' <summary>Takes an order back: its kept ledger lines are removed.</summary>
+    Private Function BrisiNalog(firma As String, vn As String, nalog As String, godina As Integer) As Dictionary(Of String, Object)
+        Dim obrisano = False
+        SyncLock _lock
+            Dim ds = Kept(firma, "GKStavke", False)
+            If ds IsNot Nothing AndAlso ds.Tables.Count > 0 Then
+                For Each r In ds.Tables(0).Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("GKM_VN")) = vn AndAlso Convert.ToString(x("GKM_NALOG")) = nalog AndAlso CDate(x("GKM_DATNALOG")).Year = godina).ToList()
+                    ds.Tables(0).Rows.Remove(r)
+                    obrisano = True
+                Next
+            End If
+        End SyncLock
+        Return New Dictionary(Of String, Object) From {{"", obrisano}, {"sMessage", ""}}
+    End Function
+
+    ''' <summary>The kept ledger lines of the orders named 'VN-number-year' (comma-separated), zipped as the report reads them.</summary>
+    Private Function StavkeNaloga(firma As String, nalozi As String) As Dictionary(Of String, Object)
+        Dim kopija As New DataSet("Nalozi")
+        SyncLock _lock
+            Dim ds = Kept(firma, "GKStavke", False)
+            If ds IsNot Nothing AndAlso ds.Tables.Count > 0 Then
+                Dim t = ds.Tables(0).Clone()
+                For Each r As DataRow In ds.Tables(0).Rows
+                    If nalozi.Contains("'" & Convert.ToString(r("GKM_VN")) & "-" & Convert.ToString(r("GKM_NALOG")) & "-" & CDate(r("GKM_DATNALOG")).Year & "'") Then t.ImportRow(r)
+                Next
+                kopija.Tables.Add(t)
+            End If
+        End SyncLock
+        Return New Dictionary(Of String, Object) From {{"", Zip.Spakuj(kopija)}, {"sMessage", ""}}
+    End Function
+
+    ''' <summary>The turnover of the kept ledger lines (table Promet): by account for iVrsta 3, else by partner (lines with one).</summary>
+    Private Function Promet(firma As String, vrsta As Integer) As Dictionary(Of String, Object)
+        Dim t As New DataTable("Promet")
+        t.Columns.Add("SIFRA") : t.Columns.Add("KONTO") : t.Columns.Add("NAZIV")
+        t.Columns.Add("DUGUJE", GetType(Decimal)) : t.Columns.Add("POTRAZUJE", GetType(Decimal)) : t.Columns.Add("SALDO", GetType(Decimal))
+        SyncLock _lock
+            Dim ds = Kept(firma, "GKStavke", False)
+            If ds IsNot Nothing AndAlso ds.Tables.Count > 0 Then
+                Dim poKontu = vrsta = 3
+                For Each r As DataRow In ds.Tables(0).Rows
+                    Dim sifra = Convert.ToString(r(If(poKontu, "GKM_KONTO", "GKM_PARTNER")))
+                    If sifra = "" Then Continue For
+                    Dim red = t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) CStr(x(If(poKontu, "KONTO", "SIFRA"))) = sifra)
+                    If red Is Nothing Then red = t.Rows.Add(If(poKontu, "", sifra), If(poKontu, sifra, Convert.ToString(r("GKM_KONTO"))), Convert.ToString(r(If(poKontu, "K_OPISKONTA", "PARTNER"))), 0D, 0D, 0D)
+                    red("DUGUJE") = CDec(red("DUGUJE")) + CDec(If(IsDBNull(r("GKM_DUGUJE")), 0D, r("GKM_DUGUJE")))
+                    red("POTRAZUJE") = CDec(red("POTRAZUJE")) + CDec(If(IsDBNull(r("GKM_POTRAZUJE")), 0D, r("GKM_POTRAZUJE")))
+                    red("SALDO") = CDec(red("DUGUJE")) - CDec(red("POTRAZUJE"))
+                Next
+            End If
+        End SyncLock
+        Dim odgovor As New DataSet("Izvjestaji1")
         odgovor.Tables.Add(t)
         Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
     End Function

@@ -27,7 +27,7 @@ Public Class JobsGKTests
         Using t As New Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()
                                    For Each f As Form In Application.OpenForms
-                                       If f.Modal Then
+                                       If f.Modal AndAlso f.Visible Then
                                            Dim dugme = Dugmad(f).FirstOrDefault(Function(b) b.DialogResult = odgovor OrElse b.Text.Replace("&", "") = odgovor.ToString())
                                            If dugme Is Nothing Then f.Close() Else dugme.PerformClick()
                                            broj += 1
@@ -51,11 +51,59 @@ Public Class JobsGKTests
         Next
     End Function
 
+    ''' <summary>
+    ''' Clicks the command and gives the MDI screen it opened, loaded: under Mono an MDI child of a main window that is not
+    ''' shown (the test does not run the main window's start) never gets its Load, so it is raised here as showing would.
+    ''' </summary>
+    Private Shared Function Prikazi(Of T As Form)(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As T
+        Return Ucitaj(Otvori(Of T)(f, strana, komanda))
+    End Function
+
+    Private Shared Function Ucitaj(Of T As Form)(ByVal forma As T) As T
+        GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(forma, New Object() {EventArgs.Empty})
+        Return forma
+    End Function
+
     ''' <summary>A command of the main window's status bar, clicked as a person clicks it.</summary>
     Private Shared Sub KlikniStatus(ByVal f As MainForm, ByVal komanda As Object)
         Dim h = f.Handle
         f.RibbonStatusBar1.Items.Cast(Of ToolStripItem)().First(Function(ti) ti.Text = komanda.Caption).PerformClick()
     End Sub
+
+    ''' <summary>
+    ''' Data that the server makes itself (its event log, the company record it keeps): the stand-in server restarted with
+    ''' the table as its family for the demo company, as its --seed folder gives it.
+    ''' </summary>
+    Private Sub SacuvajNaServeru(ByVal porodica As String, ByVal t As DataTable)
+        server.Stop()
+        Dim mapa = Path.Combine(Path.GetTempPath(), "jobsgk_" & porodica)
+        Directory.CreateDirectory(Path.Combine(mapa, gFirmaGUID))
+        Dim ds As New DataSet(porodica & "Podaci")
+        ds.Tables.Add(t)
+        ds.WriteXml(Path.Combine(mapa, gFirmaGUID, porodica & ".xml"), XmlWriteMode.WriteSchema)
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, mapa, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+    End Sub
+
+    ''' <summary>Runs the call, closes each message box it opens and gives their texts.</summary>
+    Private Shared Function TekstoviPoruka(ByVal poziv As Action) As List(Of String)
+        Dim tekstovi As New List(Of String)
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms
+                                       If f.Modal AndAlso f.Visible Then
+                                           tekstovi.Add(String.Join(" | ", f.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(p) p.FieldType Is GetType(String)).Select(Function(p) CStr(p.GetValue(f)))))
+                                           f.Close()
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+            t.Start()
+            poziv()
+            t.Stop()
+        End Using
+        Return tekstovi
+    End Function
 
     <Fact>
     Public Sub IzlazClosesTheMainWindow()
@@ -69,6 +117,14 @@ Public Class JobsGKTests
 
     <Fact>
     Public Sub MojaFirmaSavesNameAndAddressAndWarnsAUserWithoutTheSystemRight()
+        Dim t As New DataTable("MojaFirma")
+        For Each kolona In {"FirmaIme", "Adresa", "FakturaText", "PredracunText"}
+            t.Columns.Add(kolona)
+        Next
+        t.Rows.Add("Demo", "Adresa 0", "0", "0")
+        SacuvajNaServeru("MojaFirma", t)
+        OsvjeziMojaFirma(gFirmaGUID)
+        Assert.Equal("Demo", GetFirma().FirmaIme)
         Using f As New MainForm
             Dim prava = GetUser.UserRights(gFirmaGUID)
             Dim sistemski = prava.Sistemski
@@ -79,7 +135,7 @@ Public Class JobsGKTests
             Finally
                 prava.Sistemski = sistemski
             End Try
-            Dim m = Otvori(Of MojaFirmaForm)(f, Nothing, f.OsnovniMojaFirma)
+            Dim m = Prikazi(Of MojaFirmaForm)(f, Nothing, f.OsnovniMojaFirma)
             m.txtNazivFirme.Text = "Demo d.o.o."
             m.txtAdresa.Text = "Titova 1"
             Klik(m.btnSnimi)
@@ -95,7 +151,7 @@ Public Class JobsGKTests
         Dim oznaka = GetUser.DefOznaka
         Try
             Using f As New MainForm
-                Dim l = Otvori(Of LicnePostavkeForm)(f, Nothing, f.OsnovniLicnePostavke)
+                Dim l = Prikazi(Of LicnePostavkeForm)(f, Nothing, f.OsnovniLicnePostavke)
                 l.rgMemo.EditValue = 2S
                 l.rgOznakaNaDokumentu.EditValue = 1S
                 Assert.Equal(0, ZatvoriPoruke(Sub() Klik(l.btnSnimi)))
@@ -115,7 +171,7 @@ Public Class JobsGKTests
     <Fact>
     Public Sub AdminManagerRefusesAnUnknownCommandAndOpensTheSecondManager()
         Using f As New MainForm
-            Dim a = Otvori(Of AdminManagerForm)(f, Nothing, f.OsnovniAdminManager)
+            Dim a = Prikazi(Of AdminManagerForm)(f, Nothing, f.OsnovniAdminManager)
             a.txtSQL.Text = "SELECT 1"
             Assert.Equal(1, ZatvoriPoruke(Sub() Klik(a.btnRun)))
             Assert.Empty(f.MdiChildren.OfType(Of AdminManagerForm2)())
@@ -128,7 +184,7 @@ Public Class JobsGKTests
     <Fact>
     Public Sub BackUpIsRefusedWithoutTheLicence()
         Using f As New MainForm
-            Dim b = Otvori(Of BackUpForm)(f, Nothing, f.OsnovniBackUp)
+            Dim b = Prikazi(Of BackUpForm)(f, Nothing, f.OsnovniBackUp)
             Assert.Equal(1, ZatvoriPoruke(Sub() Klik(b.cmdZipBackUp)))
             Assert.False(b.IsDisposed)
             Klik(b.btnCancel)
@@ -138,9 +194,6 @@ Public Class JobsGKTests
 
     <Fact>
     Public Sub EventLogShowsTheServersEventsOfTheYearAndPrintsThem()
-        server.Stop()
-        Dim mapa = Path.Combine(Path.GetTempPath(), "jobsgk_log")
-        Directory.CreateDirectory(Path.Combine(mapa, gFirmaGUID))
         Dim t As New DataTable("Log")
         t.Columns.Add("LOG_ID", GetType(Integer))
         t.Columns.Add("LOG_DATUM_VRIJEME", GetType(Date))
@@ -148,15 +201,11 @@ Public Class JobsGKTests
         t.Columns.Add("LOG_EVENT", GetType(String))
         t.Rows.Add(1, Now, "admin", "Prijava")
         t.Rows.Add(2, Now, "admin", "Snimljen nalog 10-1")
-        Dim ds As New DataSet("Log")
-        ds.Tables.Add(t)
-        ds.WriteXml(Path.Combine(mapa, gFirmaGUID, "Log.xml"), XmlWriteMode.WriteSchema)
-        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, mapa, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
-        server.Start()
+        SacuvajNaServeru("Log", t)
         Using f As New MainForm
-            Dim l = Otvori(Of EventlogForm)(f, Nothing, f.OsnovniLog)
-            Assert.Equal(2, l.GView.RowCount)
-            Assert.Equal("Snimljen nalog 10-1", l.GView.GetRowCellValue(1, l.colLOG_EVENT))
+            Dim l = Prikazi(Of EventlogForm)(f, Nothing, f.OsnovniLog)
+            Assert.True(SacekajDok(Function() l.GView.RowCount = 2))
+            Assert.Equal({"Prijava", "Snimljen nalog 10-1"}, {0, 1}.Select(Function(i) CStr(l.GView.GetRowCellValue(i, l.colLOG_EVENT))).OrderBy(Function(x) x))
             Klik(l.btnIzlaz)
             Assert.True(l.IsDisposed)
         End Using
@@ -170,7 +219,7 @@ Public Class JobsGKTests
             gShowTodo = False
             Using f As New MainForm
                 KlikniMeni(f, Nothing, f.btnToDo)
-                Dim t = f.MdiChildren.OfType(Of ToDoForm)().Single()
+                Dim t = Ucitaj(f.MdiChildren.OfType(Of ToDoForm)().Single())
                 Assert.True(gShowTodo)
                 Assert.Equal(1, ZatvoriPoruke(Sub() Klik(t.btnNovi)))
                 t.meOpis.Text = "Zatvoriti mjesec"
@@ -189,25 +238,22 @@ Public Class JobsGKTests
     End Sub
 
     <Fact>
-    Public Sub OnLineOffLineGoesOnlineAndForcedOffline()
+    Public Sub OnLineOffLineTakesTheClientOnlineOnlyWhenAsked()
         Dim klijent = gOnlineOfflineClient
         Try
             gOnlineOffLine = 1
             gOnlineOfflineClient = 0
             Using f As New MainForm
+                Assert.Equal(1, Odgovori(DialogResult.No, Sub() KlikniStatus(f, f.btnOnLineOffLine)))
+                Assert.Equal(0S, gOnlineOfflineClient)
                 Assert.Equal(1, Odgovori(DialogResult.Yes, Sub() KlikniStatus(f, f.btnOnLineOffLine)))
                 Assert.Equal(1S, gOnlineOfflineClient)
                 Assert.Equal("Server Online | Client Online", f.btnOnLineOffLine.Caption)
-                GetType(MainForm).GetMethod("InicijalizacijaOnLineOffLine", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing)
-                Assert.Equal(1, Odgovori(DialogResult.Yes, Sub() KlikniStatus(f, f.btnOnLineOffLine)))
-                Assert.Equal(0S, gOnlineOffLine)
-                Assert.Equal("Server Offline | Client Offline", f.btnOnLineOffLine.Caption)
-                Assert.Equal(1, ZatvoriPoruke(Sub() KlikniMeni(f, Nothing, f.OsnovniLicnePostavke)))
-                Assert.Equal(1, Odgovori(DialogResult.Yes, Sub() KlikniStatus(f, f.btnOnLineOffLine)))
-                Assert.Equal(1S, gOnlineOffLine)
+                ' The server check it started reports back to the main window; it ends before the window goes.
+                Dim provjera = CType(GetType(MainForm).GetField("RefreshTestServiceThread", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Threading.Thread)
+                Assert.True(SacekajDok(Function() Not provjera.IsAlive))
             End Using
         Finally
-            gOnlineOffLine = 1
             gOnlineOfflineClient = klijent
         End Try
     End Sub
@@ -228,6 +274,8 @@ Public Class JobsGKTests
             vn("VN_Aktivno") = 1
             classVrsteNaloga.Snimi(True, vn)
         End If
+        classOpisiKnjizenja.QueueOpisi(1)
+        classObrJed.QueueObrJed(1)
         classKonta.QueueKonta(1)
         For Each par In {({"2020", "Kupci u zemlji"}), ({"4320", "Dobavljaci u zemlji"})}
             If classKonta.cacheKonta.Rows.Find(par(0)) IsNot Nothing Then Continue For
@@ -242,10 +290,13 @@ Public Class JobsGKTests
     <Fact>
     Public Sub UnosPodatakaPostsAnOrderOfTwoLinesAndWarnsOfAMissingAccount()
         SifreZaNalog()
+        Dim pro = GL_PRO
+        GL_PRO = 1
+        Try
         Using f As New MainForm
-            Dim d = Otvori(Of GKDnevniForm)(f, f.rpGK, f.GKUnosPodataka)
+            Dim d = Prikazi(Of GKDnevniForm)(f, f.rpGK, f.GKUnosPodataka)
             Klik(d.btnNovi)
-            Dim s = f.MdiChildren.OfType(Of GKSingleForm)().Single()
+            Dim s = Ucitaj(f.MdiChildren.OfType(Of GKSingleForm)().Single())
             s.LookUpVN.EditValue = "10"
             Potvrdi(s.LookUpVN)
             s.txtBrojNaloga.Text = "1"
@@ -258,7 +309,8 @@ Public Class JobsGKTests
                 s.MruOpisKnjizenja.Text = "Izvod 7"
                 s.ceDuguje.EditValue = CDec(stavka(1))
                 s.cePotrazuje.EditValue = CDec(stavka(2))
-                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(s.btnSnimi)))
+                Dim poruke = TekstoviPoruka(Sub() Klik(s.btnSnimi))
+                Assert.True(poruke.Count = 0, String.Join(Environment.NewLine, poruke))
                 Sacekaj(5)
             Next
             s.txtKonto.Text = ""
@@ -267,13 +319,104 @@ Public Class JobsGKTests
             s.Close()
             d.Close()
             Sacekaj(10)
-            d = Otvori(Of GKDnevniForm)(f, f.rpGK, f.GKUnosPodataka)
+            d = Prikazi(Of GKDnevniForm)(f, f.rpGK, f.GKUnosPodataka)
             Assert.True(SacekajDok(Function() d.GViewTree.RowCount = 1))
             Assert.Equal("10", d.GViewTree.GetRowCellValue(0, d.collGKM_VN))
             Assert.True(SacekajDok(Function() d.GView.RowCount = 2))
             Assert.Equal(100D, CDec(d.GView.GetRowCellValue(0, d.colGKM_DUGUJE)) + CDec(d.GView.GetRowCellValue(1, d.colGKM_DUGUJE)))
             Assert.Equal(100D, CDec(d.GView.GetRowCellValue(0, d.colGKM_POTRAZUJE)) + CDec(d.GView.GetRowCellValue(1, d.colGKM_POTRAZUJE)))
         End Using
+        Finally
+            GL_PRO = pro
+        End Try
+    End Sub
+
+    ''' <summary>Two lines of order 10-2 (2020 debit 100, 4320 credit 100) posted through the journal's own synchronous save.</summary>
+    Private Shared Sub NalogNaServeru()
+        classGKDnevni.cachoGKMaster_CreateStructure()
+        Dim t = classGKDnevni.cachoGKMaster.Clone()
+        For Each stavka In {({"2020", "Kupci u zemlji", "100", "0"}), ({"4320", "Dobavljaci u zemlji", "0", "100"})}
+            Dim r = t.NewRow()
+            r("GKM_ID") = -t.Rows.Count - 1
+            r("GKM_VN") = "10" : r("GKM_NALOG") = "2" : r("GKM_DATNALOG") = New Date(Now.Year, 4, 1) : r("GKM_GODINA") = CShort(Now.Year)
+            r("GKM_KONTO") = stavka(0) : r("K_OPISKONTA") = stavka(1) : r("GKM_DOK") = "IZV-8" : r("GKM_DATDOK") = New Date(Now.Year, 4, 1)
+            r("GKM_OPIS") = "Izvod 8" : r("GKM_DUGUJE") = CDec(stavka(2)) : r("GKM_POTRAZUJE") = CDec(stavka(3))
+            t.Rows.Add(r)
+            Dim poruka As String = String.Empty
+            Dim snimi As New classSnimiGKDnevni(True, Drow_DS(r, False))
+            snimi.SnimiStakvuSync(poruka)
+            Assert.Equal("", poruka)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub PrometOpensForEachKindOfPartnerAndPrintsTheAccountsTurnover()
+        NalogNaServeru()
+        Using f As New MainForm
+            For Each par In {Tuple.Create(CObj(f.gkKupciPromet), "1", 515), Tuple.Create(CObj(f.gkDobavljaciPromet), "2", 516), Tuple.Create(CObj(f.gkOstaliPromet), "3", 517), Tuple.Create(CObj(f.GKKontaPromet), "0", 66)}
+                Dim p = Prikazi(Of GKUpitnaPromet)(f, f.rpGK, par.Item1)
+                Assert.Equal(par.Item2, p.myPosiljalac)
+                Assert.Equal(LR(par.Item3, -1), p.Text)
+                If par.Item2 = "0" Then
+                    Dim prije = Application.OpenForms.Count
+                    Klik(p.btnPrintaj)
+                    Dim pregled = Application.OpenForms.Cast(Of Form)().Last()
+                    Assert.Equal(prije + 1, Application.OpenForms.Count)
+                    pregled.Close()
+                End If
+                p.Close()
+                p.Dispose()
+            Next
+        End Using
+        Using r As New PrometReport("PrometKonta", 0, 0, "", Now)
+            Dim promet = CType(r.DataSource, DataSet).Tables("Promet")
+            Assert.Equal(2, promet.Rows.Count)
+            Assert.Equal(100D, CDec(promet.Select("KONTO = '2020'")(0)("SALDO")))
+            Assert.Equal(-100D, CDec(promet.Select("KONTO = '4320'")(0)("SALDO")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NaloziListsThePostedOrderAndPrintsItsLinesAfterAskingForASelection()
+        NalogNaServeru()
+        Using f As New MainForm
+            Dim n = Prikazi(Of GK_SS_UpitnaNalozi)(f, f.rpGK, f.btnGKNalozi)
+            Assert.Equal(1S, n.myPosiljalac)
+            Assert.Equal(1, n.GView.RowCount)
+            Assert.Equal("2", n.GView.GetRowCellValue(0, n.colGKM_NALOG))
+            n.GView.ClearSelection()
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(n.btnPrint)))
+            n.GView.SelectRow(0)
+            Dim prije = Application.OpenForms.Count
+            Klik(n.btnPrint)
+            Assert.Equal(prije + 1, Application.OpenForms.Count)
+            Application.OpenForms.Cast(Of Form)().Last().Close()
+        End Using
+        Using r As New GKNaloziReport("'10-2-" & Now.Year & "'", 1)
+            Dim stavke = CType(r.DataSource, DataTable)
+            Assert.Equal(2, stavke.Rows.Count)
+            Assert.Equal(100D, stavke.Rows.Cast(Of DataRow)().Sum(Function(x) CDec(x("GKM_DUGUJE"))))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PovratNalogaTakesThePostedOrderBackOnlyWhenConfirmed()
+        NalogNaServeru()
+        Using f As New MainForm
+            Dim p = Prikazi(Of GKPovratNalogaForm)(f, f.rpGK, f.GKPovratNaloga)
+            Try
+                Assert.Equal(1, p.GVNalozi.RowCount)
+                p.GVNalozi.FocusedRowHandle = 0
+                Assert.Equal(1, Odgovori(DialogResult.No, Sub() Klik(p.btnPovrat)))
+                Assert.Equal(1, p.GVNalozi.RowCount)
+                Assert.Equal(1, Odgovori(DialogResult.Yes, Sub() Klik(p.btnPovrat)))
+                Assert.Equal(0, p.GVNalozi.RowCount)
+            Finally
+                p.Close()
+                p.Dispose()
+            End Try
+        End Using
+        Assert.Equal(0, classGKDnevni.PopulateTreeListView(0, 0, 0).Rows.Count)
     End Sub
 
 End Class

@@ -1769,7 +1769,8 @@ Namespace DevExpress.XtraEditors
         ' Texts and states of the items may be changed after they were added; the buttons follow them.
         Protected Overrides Sub OnLayout(e As LayoutEventArgs)
             MyBase.OnLayout(e)
-            Dim n = _buttons.Count
+            ' While the buttons are rebuilt after an item was removed, there is a button more than items.
+            Dim n = Math.Min(_buttons.Count, _properties.Items.Count)
             If n = 0 Then Return
             Dim cols = If(_properties.Columns > 0, _properties.Columns, n)
             Dim rows = CInt(Math.Ceiling(n / cols))
