@@ -104,6 +104,7 @@ Public Class Store
         If op.Contract = "ICloudGK" AndAlso op.Name = "PopulateTreeListView" Then Return Nalozi(firma, "GKM_")
         If op.Contract = "ICloudGK" AndAlso op.Name = "PopulateGridNaloga" Then Return Nalozi(firma, "")
         If op.Contract = "ICloudGK" AndAlso op.Name = "PopulateGridPovratNaloga" Then Return Nalozi(firma, "GKM_")
+        If op.Contract = "ICloudGK" AndAlso op.Name = "KarticeIzvjestajiBrzi" Then Return BrzaKartica(firma, Convert.ToString(ulaz("nazivIzvjestaja")), Convert.ToString(ulaz("xPar1")))
         If op.Contract = "ICloudGK" AndAlso op.Name = "BrisiNalog" Then Return BrisiNalog(firma, Convert.ToString(ulaz("VN")), Convert.ToString(ulaz("Nalog")), CInt(ulaz("Godina")))
         If op.Contract = "ICloudGK" AndAlso op.Name = "GK_SS_NaloziReport_Byte" Then Return StavkeNaloga(firma, Convert.ToString(ulaz("xNalozi")))
         If op.Contract = "ICloudGK" AndAlso op.Name = "GKPrometSvega" Then Return Promet(firma, CInt(ulaz("iVrsta")))
@@ -183,22 +184,43 @@ Public Class Store
         Return izlaz
     End Function
 
-    ''' <summary>The ledger's orders: one row per order type, number and year of the kept lines (columns VN ... with the given prefix).</summary>
+    ''' <summary>The ledger's orders: one row per order type, number and year of the kept lines (columns VN ... with the given prefix), with their key LokalniID (type-number-year).</summary>
     Private Function Nalozi(firma As String, prefiks As String) As Dictionary(Of String, Object)
         Dim t As New DataTable("Nalozi")
-        t.Columns.Add(prefiks & "VN") : t.Columns.Add(prefiks & "NALOG") : t.Columns.Add(prefiks & "DATNALOG", GetType(Date)) : t.Columns.Add(prefiks & "GODINA", GetType(Short))
+        t.Columns.Add(prefiks & "VN") : t.Columns.Add(prefiks & "NALOG") : t.Columns.Add(prefiks & "DATNALOG", GetType(Date)) : t.Columns.Add(prefiks & "GODINA", GetType(Short)) : t.Columns.Add("LokalniID")
         SyncLock _lock
             Dim ds = Kept(firma, "GKStavke", False)
             If ds IsNot Nothing AndAlso ds.Tables.Count > 0 Then
                 For Each r As DataRow In ds.Tables(0).Rows
                     Dim godina = CShort(CDate(r("GKM_DATNALOG")).Year)
                     If t.Select(String.Format("{0}VN = '{1}' AND {0}NALOG = '{2}' AND {0}GODINA = {3}", prefiks, r("GKM_VN"), r("GKM_NALOG"), godina)).Length = 0 Then
-                        t.Rows.Add(r("GKM_VN"), r("GKM_NALOG"), r("GKM_DATNALOG"), godina)
+                        t.Rows.Add(r("GKM_VN"), r("GKM_NALOG"), r("GKM_DATNALOG"), godina, r("GKM_VN") & "-" & r("GKM_NALOG") & "-" & godina)
                     End If
                 Next
             End If
         End SyncLock
         Dim odgovor As New DataSet("Nalozi")
+        odgovor.Tables.Add(t)
+        Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
+    End Function
+
+    ''' <summary>The quick card (table BrzaKartica): the kept ledger lines of one account ("Konta") or else of one partner.</summary>
+    Private Function BrzaKartica(firma As String, naziv As String, sifra As String) As Dictionary(Of String, Object)
+        Dim t As New DataTable("BrzaKartica")
+        For Each k In {"ID", "RBR", "GRUPA", "VN", "NALOG", "DATNALOG", "DOK", "DATDOK", "DPO", "OPIS", "OBRJED", "DUG", "POT", "SAL"}
+            t.Columns.Add(k, If({"ID", "RBR"}.Contains(k), GetType(Integer), If(k.StartsWith("DAT") OrElse k = "DPO", GetType(Date), If({"DUG", "POT", "SAL"}.Contains(k), GetType(Decimal), GetType(String)))))
+        Next
+        SyncLock _lock
+            Dim ds = Kept(firma, "GKStavke", False)
+            If ds IsNot Nothing AndAlso ds.Tables.Count > 0 Then
+                For Each r As DataRow In ds.Tables(0).Rows
+                    If Convert.ToString(r(If(naziv = "Konta", "GKM_KONTO", "GKM_PARTNER"))) <> sifra Then Continue For
+                    Dim dug = If(IsDBNull(r("GKM_DUGUJE")), 0D, CDec(r("GKM_DUGUJE"))), pot = If(IsDBNull(r("GKM_POTRAZUJE")), 0D, CDec(r("GKM_POTRAZUJE")))
+                    t.Rows.Add(r("GKM_ID"), 0, sifra, r("GKM_VN"), r("GKM_NALOG"), r("GKM_DATNALOG"), r("GKM_DOK"), r("GKM_DATDOK"), r("GKM_DPO"), r("GKM_OPIS"), r("GKM_OBRJED"), dug, pot, dug - pot)
+                Next
+            End If
+        End SyncLock
+        Dim odgovor As New DataSet("Izvjestaji1")
         odgovor.Tables.Add(t)
         Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
     End Function

@@ -24,22 +24,27 @@ Public Class JobsGKTests
     ''' <summary>Runs the call and answers each message box it asks with the button of the given result.</summary>
     Private Shared Function Odgovori(ByVal odgovor As DialogResult, ByVal poziv As Action) As Integer
         Dim broj As Integer = 0
+        Dim odgovoreni As New HashSet(Of Form)
         Using t As New Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms
-                                       If f.Modal AndAlso f.Visible Then
-                                           Dim dugme = Dugmad(f).FirstOrDefault(Function(b) b.DialogResult = odgovor OrElse b.Text.Replace("&", "") = odgovor.ToString())
-                                           If dugme Is Nothing Then f.Close() Else dugme.PerformClick()
-                                           broj += 1
-                                           Exit For
-                                       End If
-                                   Next
+                                   ' The newest modal window not answered yet: one closed before may still be listed.
+                                   Dim f = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal AndAlso Not odgovoreni.Contains(x))
+                                   If f IsNot Nothing Then odgovoreni.Add(f)
+                                   If f Is Nothing Then Exit Sub
+                                   Dim dugme = Dugmad(f).FirstOrDefault(Function(b) b.DialogResult = odgovor OrElse b.Text.Replace("&", "") = odgovor.ToString())
+                                   If dugme Is Nothing Then f.Close() Else dugme.PerformClick()
+                                   broj += 1
                                End Sub
             t.Start()
             poziv()
             t.Stop()
         End Using
         Return broj
+    End Function
+
+    ''' <summary>Runs the call and closes each message box it opens, the newest first (a form that was shown modal and closed may stay listed).</summary>
+    Private Shared Function ZatvoriPoruke(ByVal poziv As Action) As Integer
+        Return Odgovori(DialogResult.OK, poziv)
     End Function
 
     Private Shared Iterator Function Dugmad(ByVal c As Control) As IEnumerable(Of Button)
@@ -88,15 +93,14 @@ Public Class JobsGKTests
     ''' <summary>Runs the call, closes each message box it opens and gives their texts.</summary>
     Private Shared Function TekstoviPoruka(ByVal poziv As Action) As List(Of String)
         Dim tekstovi As New List(Of String)
+        Dim zatvoreni As New HashSet(Of Form)
         Using t As New Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms
-                                       If f.Modal AndAlso f.Visible Then
-                                           tekstovi.Add(String.Join(" | ", f.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(p) p.FieldType Is GetType(String)).Select(Function(p) CStr(p.GetValue(f)))))
-                                           f.Close()
-                                           Exit For
-                                       End If
-                                   Next
+                                   Dim f = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal AndAlso Not zatvoreni.Contains(x))
+                                   If f IsNot Nothing Then zatvoreni.Add(f)
+                                   If f Is Nothing Then Exit Sub
+                                   tekstovi.Add(String.Join(" | ", f.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(p) p.FieldType Is GetType(String)).Select(Function(p) CStr(p.GetValue(f)))))
+                                   f.Close()
                                End Sub
             t.Start()
             poziv()
@@ -417,6 +421,34 @@ Public Class JobsGKTests
             End Try
         End Using
         Assert.Equal(0, classGKDnevni.PopulateTreeListView(0, 0, 0).Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub BrzaKarticaOpensForAccountsAndEachKindOfPartnerAndShowsTheAccountsLines()
+        NalogNaServeru()
+        Using f As New MainForm
+            For Each par In {Tuple.Create(CObj(f.GKKupciBrzaKartica), "1", "Kupci"), Tuple.Create(CObj(f.GKDobavljaciBrzaKartica), "2", "Dobavljaci"), Tuple.Create(CObj(f.GKOstaliPartneriBrzaKartica), "3", "Ostali"), Tuple.Create(CObj(f.GKBrzaKartica), "0", "Konta")}
+                Dim k = Prikazi(Of GKBrzaKarticaForm)(f, f.rpGK, par.Item1)
+                Assert.Equal(par.Item2, k.myPosiljalac)
+                Assert.Equal("Brza kartica - " & par.Item3, k.Text)
+                If par.Item2 = "0" Then
+                    Assert.Equal(1, ZatvoriPoruke(Sub() Klik(k.btnPrintaj)))
+                    k.txtPartneri.Text = "2020"
+                    Using r = k.NapraviIzvjestaj()
+                        Dim kartica = CType(r.DataSource, DataSet).Tables("BrzaKartica")
+                        Assert.Equal(1, kartica.Rows.Count)
+                        Assert.Equal(100D, CDec(kartica.Rows(0)("DUG")))
+                        Assert.Equal("IZV-8", kartica.Rows(0)("DOK"))
+                    End Using
+                    Dim prije = Application.OpenForms.Count
+                    Klik(k.btnPrintaj)
+                    Assert.Equal(prije + 1, Application.OpenForms.Count)
+                    Application.OpenForms.Cast(Of Form)().Last().Close()
+                End If
+                k.Close()
+                k.Dispose()
+            Next
+        End Using
     End Sub
 
 End Class
