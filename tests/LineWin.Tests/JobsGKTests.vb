@@ -24,7 +24,7 @@ Public Class JobsGKTests
     ''' <summary>Runs the call and answers each message box it asks with the button of the given result.</summary>
     Private Shared Function Odgovori(ByVal odgovor As DialogResult, ByVal poziv As Action) As Integer
         Dim broj As Integer = 0
-        Dim odgovoreni As New HashSet(Of Form)
+        Dim odgovoreni As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
         Using t As New Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()
                                    ' The newest modal window not answered yet: one closed before may still be listed.
@@ -93,7 +93,7 @@ Public Class JobsGKTests
     ''' <summary>Runs the call, closes each message box it opens and gives their texts.</summary>
     Private Shared Function TekstoviPoruka(ByVal poziv As Action) As List(Of String)
         Dim tekstovi As New List(Of String)
-        Dim zatvoreni As New HashSet(Of Form)
+        Dim zatvoreni As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
         Using t As New Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()
                                    Dim f = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal AndAlso Not zatvoreni.Contains(x))
