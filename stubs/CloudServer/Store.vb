@@ -16,7 +16,7 @@ Public Class Store
 
     Private Shared ReadOnly Brisanja As String() = {"Obrisi", "Brisi", "Delete", "Remove", "Izbrisi"}
     Private Shared ReadOnly Snimanja As String() = {"Snimi", "Save", "Insert", "Update", "Izmjeni", "Dodaj", "Add", "Set", "Upisi", "Kreiraj", "Create", "Spremi", "Razmjena"}
-    Private Shared ReadOnly Citanja As String() = {"Get", "Load", "Refresh", "Grid", "Lista", "Populate", "Popis", "Read", "Ucitaj", "Vrati", "Prikazi", "Show", "Daj", "Select", "List"}
+    Private Shared ReadOnly Citanja As String() = {"Get", "Load", "Refresh", "Grid", "Lista", "Populate", "Popis", "Read", "Ucitaj", "Vrati", "Prikazi", "Show", "Daj", "Select"}
 
     ' company -> family -> kept data
     Private ReadOnly _podaci As New Dictionary(Of String, Dictionary(Of String, DataSet))(StringComparer.OrdinalIgnoreCase)
@@ -47,7 +47,7 @@ Public Class Store
                     vrsta = VrstaOperacije.Brisanje : dijelovi.Remove(d) : Exit For
                 ElseIf glagol(d, Snimanja) Then
                     vrsta = VrstaOperacije.Snimanje : dijelovi.Remove(d) : Exit For
-                ElseIf glagol(d, Citanja) Then
+                ElseIf glagol(d, Citanja) OrElse String.Equals(d, "List", StringComparison.OrdinalIgnoreCase) Then
                     dijelovi.Remove(d) : Exit For
                 End If
             Next
@@ -98,16 +98,21 @@ Public Class Store
         Dim vrsta = Razlozi(op.Name, porodica)
         Dim firma = ulaz.Where(Function(p) p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) >= 0 AndAlso TypeOf p.Value Is String).Select(Function(p) CStr(p.Value)).FirstOrDefault()
         If firma Is Nothing Then firma = ""
-        ' The ledger's lines (CloudGK): SnimiStavku keeps them, PopulateGrid reads the same family, and
-        ' PopulateTreeListView gives their orders (one row per type, number and year).
+        ' The ledger's lines (CloudGK): SnimiStavku keeps them and PopulateGrid reads the same family.
         If op.Contract = "ICloudGK" AndAlso {"SnimiStavku", "PopulateGrid"}.Contains(op.Name) Then porodica = "GKStavke"
-        If op.Contract = "ICloudGK" AndAlso op.Name = "PopulateTreeListView" Then Return Nalozi(firma, "GKM_")
-        If op.Contract = "ICloudGK" AndAlso op.Name = "PopulateGridNaloga" Then Return Nalozi(firma, "")
-        If op.Contract = "ICloudGK" AndAlso op.Name = "PopulateGridPovratNaloga" Then Return Nalozi(firma, "GKM_")
-        If op.Contract = "ICloudGK" AndAlso op.Name = "KarticeIzvjestajiBrzi" Then Return BrzaKartica(firma, Convert.ToString(ulaz("nazivIzvjestaja")), Convert.ToString(ulaz("xPar1")))
-        If op.Contract = "ICloudGK" AndAlso op.Name = "BrisiNalog" Then Return BrisiNalog(firma, Convert.ToString(ulaz("VN")), Convert.ToString(ulaz("Nalog")), CInt(ulaz("Godina")))
-        If op.Contract = "ICloudGK" AndAlso op.Name = "GK_SS_NaloziReport_Byte" Then Return StavkeNaloga(firma, Convert.ToString(ulaz("xNalozi")))
-        If op.Contract = "ICloudGK" AndAlso op.Name = "GKPrometSvega" Then Return Promet(firma, CInt(ulaz("iVrsta")))
+        ' The answers below come from the kept lines; while none are kept, these operations are answered as any other.
+        Dim gk = If(op.Contract = "ICloudGK", Kept(firma, "GKStavke", False), Nothing)
+        If gk IsNot Nothing AndAlso gk.Tables.Count > 0 AndAlso gk.Tables(0).Rows.Count > 0 Then
+            Select Case op.Name
+                Case "PopulateTreeListView" : Return Nalozi(firma, "GKM_")
+                Case "PopulateGridNaloga" : Return Nalozi(firma, "")
+                Case "PopulateGridPovratNaloga" : Return Nalozi(firma, "GKM_")
+                Case "KarticeIzvjestajiBrzi" : Return BrzaKartica(firma, Convert.ToString(ulaz("nazivIzvjestaja")), Convert.ToString(ulaz("xPar1")))
+                Case "BrisiNalog" : Return BrisiNalog(firma, Convert.ToString(ulaz("VN")), Convert.ToString(ulaz("Nalog")), CInt(ulaz("Godina")))
+                Case "GK_SS_NaloziReport_Byte" : Return StavkeNaloga(firma, Convert.ToString(ulaz("xNalozi")))
+                Case "GKPrometSvega" : Return Promet(firma, CInt(ulaz("iVrsta")))
+            End Select
+        End If
         ' The values sent (not the ByRef ones, which come back): scalars filter a read or a delete, and a save of scalars alone keeps them.
         Dim povratni = op.Params.Where(Function(p) p.IsByRef).Select(Function(p) p.Name).ToList()
         Dim skalari = ulaz.Where(Function(p) Not povratni.Contains(p.Key) AndAlso p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) < 0 AndAlso p.Value IsNot Nothing AndAlso (TypeOf p.Value Is String OrElse p.Value.GetType().IsPrimitive OrElse TypeOf p.Value Is Decimal OrElse TypeOf p.Value Is Guid)).ToList()
