@@ -238,6 +238,8 @@ Public Class JobsGKTests
             End Using
         Finally
             gShowTodo = prikazan
+            ' The list was never shown, so its FormClosed (which clears fToDo) may not have run.
+            If fToDo IsNot Nothing AndAlso fToDo.IsDisposed Then fToDo = Nothing
         End Try
     End Sub
 
@@ -247,6 +249,11 @@ Public Class JobsGKTests
         Try
             gOnlineOffLine = 1
             gOnlineOfflineClient = 0
+            ' Going online reloads the code lists that the start loaded first (its ConnectForm step).
+            classKonta.QueueKonta(1) : classPartneri.QueuePartneri(1) : classArtikliKategorije.QueueGrupeArtikala(1)
+            classArtikal.QueueArtikli(1) : classArtikal.QueueArtikalBarkodovi(1) : classSklad.QueueSklad(1)
+            classSklad.QueueSkladUserRights(1) : classSklad.QueueSkladPOS(1) : classCjenovnik.QueueSkladCijene_Stream(1)
+            classCarinskeTarife.QueueCarinskeTarife(1)
             Using f As New MainForm
                 Assert.Equal(1, Odgovori(DialogResult.No, Sub() KlikniStatus(f, f.btnOnLineOffLine)))
                 Assert.Equal(0S, gOnlineOfflineClient)
@@ -256,6 +263,8 @@ Public Class JobsGKTests
                 ' The server check it started reports back to the main window; it ends before the window goes.
                 Dim provjera = CType(GetType(MainForm).GetField("RefreshTestServiceThread", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Threading.Thread)
                 Assert.True(SacekajDok(Function() Not provjera.IsAlive))
+                ' Its answer queues the reload of the code lists (pool threads); they get the time to finish while the server is up.
+                Sacekaj(30)
             End Using
         Finally
             gOnlineOfflineClient = klijent
