@@ -28,6 +28,7 @@ Friend Module modSifrarnikUredi
         End If
         For Each c As DataColumn In dt.Columns
             c.ReadOnly = False
+            c.AllowDBNull = True
             c.AutoIncrement = False
         Next
         Dim novi As DataRow = dt.NewRow

@@ -51,4 +51,69 @@ Public Class JobsFUPlaTests
         Assert.Equal(3D, CDec(classSitni.cacheSitni.Rows.Find("S2")("SI_KOL")))
     End Sub
 
+    Private Shared Sub NapustiPolje(ByVal c As Control)
+        GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>An account of the chart of accounts, saved through the program's own screen (as JobsSifTests does).</summary>
+    Private Shared Sub NapraviKonto(ByVal f As MainForm, ByVal konto As String, ByVal opis As String)
+        Dim k = Otvori(Of KontniPlanForm)(f, f.rpSIF, f.SIFKontniPlan)
+        Klik(k.btnNovi)
+        k.txtK_KONTO.Text = konto
+        k.txtK_OPISKONTA.Text = opis
+        Assert.True(k.Snimi())
+        k.Close()
+    End Sub
+
+    <Fact>
+    Public Sub NomenclatureGroupsSaveTwoGroupsAndWarnOfAMissingAccount()
+        classKonta.QueueKonta(1)
+        classNomGrupe.QueueNomGrupe(1)
+        Using f As New MainForm
+            NapraviKonto(f, "0230", "Oprema")
+            Dim g = Pokreni(Of NomGrupeForm)(f, f.rpSiS, f.SSNomGrupe)
+            For Each par In {({"N1", "Racunari"}), ({"N2", "Namjestaj"})}
+                Klik(g.btnNovi)
+                g.txtGRUPA.Text = par(0)
+                g.txtNAZIV.Text = par(1)
+                For Each t In {g.txtKONTO, g.txtKONTOAM, g.txtKONTOISP, g.txtKONTORAS}
+                    t.Text = "0230"
+                    NapustiPolje(t)
+                Next
+                g.cePosto.EditValue = 20D
+                Klik(g.btnPrintaj)
+            Next
+            Klik(g.btnNovi)
+            g.txtGRUPA.Text = "N3"
+            g.txtNAZIV.Text = "Vozila"
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(g.btnPrintaj)))
+            Assert.Equal(2, classNomGrupe.cacheNomGrupe.Rows.Count)
+        End Using
+        Sacekaj()
+        classNomGrupe.QueueNomGrupe(1)
+        Assert.Equal("Racunari", classNomGrupe.cacheNomGrupe.Rows.Find("N1")("NG_NAZIV"))
+        Assert.Equal(20D, CDec(classNomGrupe.cacheNomGrupe.Rows.Find("N2")("NG_POSTOTAK")))
+    End Sub
+
+    <Fact>
+    Public Sub FixedAssetsListSavesTwoAssetsAndNumbersOneWithoutCode()
+        classSSSifrarnik.QueueStalna(1)
+        Using f As New MainForm
+            Dim s = Pokreni(Of SSSifrarnikForm)(f, f.rpSiS, f.SSSifrarnik)
+            For Each par In {({"100", "Laptop"}), ({"", "Printer"})}
+                Klik(s.btnNovi)
+                Dim red = CType(s.GCUredi.DataSource, DataTable).Rows(0)
+                If par(0) <> "" Then red("SS_SIFRA") = par(0)
+                red("SS_NAZIV") = par(1)
+                red("SS_NOMGRUPA") = "N1"
+                Klik(s.btnSnimi)
+            Next
+            SacekajDok(Function() classSSSifrarnik.cacheStalna.Rows.Count = 2)
+        End Using
+        Sacekaj()
+        classSSSifrarnik.QueueStalna(1)
+        Assert.Equal("Laptop", classSSSifrarnik.cacheStalna.Rows.Find("100")("SS_NAZIV"))
+        Assert.Equal("Printer", classSSSifrarnik.cacheStalna.Rows.Find("101")("SS_NAZIV"))
+    End Sub
+
 End Class
