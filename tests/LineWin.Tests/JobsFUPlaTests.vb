@@ -116,4 +116,46 @@ Public Class JobsFUPlaTests
         Assert.Equal("Printer", classSSSifrarnik.cacheStalna.Rows.Find("101")("SS_NAZIV"))
     End Sub
 
+    <Fact>
+    Public Sub SalaryBasesSaveTwoBasesAndWarnOfAnEmptyName()
+        Using f As New MainForm
+            Dim o = Pokreni(Of PlateOsnoviceForm)(f, f.rpPLACE, f.btnPLAOsnovice)
+            For Each naziv In {"Topli obrok", "Prevoz"}
+                Klik(o.btnNovi)
+                o.txtNaziv.Text = naziv
+                o.cboVrsta.SelectedIndex = 0
+                o.cboTipObracuna.SelectedIndex = 1
+                Klik(o.btnPrintaj)
+            Next
+            Klik(o.btnNovi)
+            o.cboVrsta.SelectedIndex = 0
+            o.cboTipObracuna.SelectedIndex = 1
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(o.btnPrintaj)))
+            Assert.Equal(2, CType(o.GCC.DataSource, DataTable).Rows.Count)
+        End Using
+        Dim ponovo = classPlateOsnovice.PopulateGridSifrarnika()
+        Assert.Equal({"Topli obrok", "Prevoz"}, ponovo.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("PLOS_NAZIV"))).ToArray())
+        Assert.Equal(nizTipovaZaPlate(1), ponovo.Rows(0)("TIP"))
+    End Sub
+
+    <Fact>
+    Public Sub SalaryAdditionsSaveTwoAndWarnOfAMissingAccount()
+        Using f As New MainForm
+            Dim d = Pokreni(Of PlateDodaciForm)(f, f.rpPLACE, f.btnPLADodaci)
+            For Each par In {({"Dodatak za smjenu", "4300"}), ({"Terenski dodatak", "4310"})}
+                Klik(d.btnNovi)
+                d.txtNaziv.Text = par(0)
+                d.txtKontoO.Text = par(1)
+                d.txtKontoT.Text = "5200"
+                Klik(d.btnPrintaj)
+            Next
+            Klik(d.btnNovi)
+            d.txtNaziv.Text = "Bez konta"
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(d.btnPrintaj)))
+            Assert.Equal(2, CType(d.GCC.DataSource, DataTable).Rows.Count)
+        End Using
+        Dim ponovo = classPlateDodaci.PopulateGridSifrarnika()
+        Assert.Equal({"4300", "4310"}, ponovo.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("PLD_KONTOO"))).ToArray())
+    End Sub
+
 End Class
