@@ -50,6 +50,16 @@ Partial Public Class UgovoriODForm
         ' The list shows the contracts of the user's year: choosing the year loads the grid.
         isLoading = False
         LockBasicWindow(False)
+        ' The kinds of work a contract names (UG_VRSTAPOSLA 1 to 5, as the contracts' Excel import lists them).
+        Dim vrste As New DataTable("VrstePosla")
+        vrste.Columns.Add("ID", GetType(Short))
+        vrste.Columns.Add("Naziv", GetType(String))
+        For Each v In {"Privremeni i povremeni poslovi", "Stručno osposobljavanje za rad bez zasnivanja radnog odnosa", "Praktična nastava i vježbe", "Rad za opće dobro u skladu s općim propisom", "Drugi angažmani u skladu sa važećim propisima"}
+            vrste.Rows.Add(vrste.Rows.Count + 1, v)
+        Next
+        cboVrstaPosla.Properties.DataSource = vrste
+        cboVrstaPosla.Properties.ValueMember = "ID"
+        cboVrstaPosla.Properties.DisplayMember = "Naziv"
         PopulateCboGodine()
     End Sub
 

@@ -279,6 +279,8 @@ Public Class Store
         If t Is GetType(Date) Then Return Date.Now
         ' The status of an exchange (RazmjenaRM's iRazmjenjeno) is 1: exchanged.
         If ime = "iRazmjenjeno" Then Return 1
+        ' A save assigns no till PLU (noviPLU): -1, which the callers read as "none".
+        If ime.EndsWith("PLU", StringComparison.OrdinalIgnoreCase) AndAlso vrsta = VrstaOperacije.Snimanje AndAlso t Is GetType(Integer) Then Return -1
         If {GetType(Integer), GetType(Long), GetType(Short), GetType(Decimal), GetType(Double), GetType(Single), GetType(Byte)}.Contains(t) Then
             ' A save gives the id of the row it kept, a read or a delete the number of rows that it names.
             Dim broj As Object = If(vrsta = VrstaOperacije.Snimanje AndAlso id IsNot Nothing AndAlso IsNumeric(id.GetType()), id, pogled.Tables(0).Rows.Count)

@@ -158,4 +158,62 @@ Public Class JobsFUPlaTests
         Assert.Equal({"4300", "4310"}, ponovo.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("PLD_KONTOO"))).ToArray())
     End Sub
 
+    ''' <summary>A worker saved through the partner list's own service-client save, and a cost centre through its screen (SIF page), both read back into the caches.</summary>
+    Private Shared Sub NapraviRadnikaIObrJed(ByVal f As MainForm, ByVal sifra As String, ByVal naziv As String, ByVal oj As String, ByVal ojNaziv As String)
+        classPartneri.QueuePartneri(1)
+        classObrJed.QueueObrJed(1)
+        Dim p = classPartneri.cachePartneri.NewRow
+        p("P_SIFRA") = sifra : p("P_NAZIV") = naziv : p("P_TIP") = 256 : p("P_Aktivno") = 1
+        Dim cp As New classPartneri()
+        cp.SnimiAsync(True, p)
+        Dim o = Pokreni(Of ObrJedForm)(f, f.rpSIF, f.SIFObracunskeJedinice)
+        Klik(o.btnNovi)
+        o.txtOJ_ID.Text = oj
+        o.txtOJ_NAZIV.Text = ojNaziv
+        o.LookUpGrad.EditValue = 1
+        Klik(o.btnPrintaj)
+        Assert.True(SacekajDok(Function()
+                                   classPartneri.QueuePartneri(1)
+                                   Return classPartneri.cachePartneri.Rows.Count > 0
+                               End Function))
+        Sacekaj(5)
+        o.Close()
+        classObrJed.QueueObrJed(1)
+        Assert.Equal(ojNaziv, classObrJed.GetObrJedNaziv(oj))
+    End Sub
+
+    <Fact>
+    Public Sub ServiceContractsSaveTwoAndWarnOfAMissingPartner()
+        Using f As New MainForm
+            NapraviRadnikaIObrJed(f, "R1", "Marko Markovic", "1", "Uprava")
+            Dim u = Pokreni(Of UgovoriODForm)(f, f.rpPLACE, f.btnPLAUgovori)
+            For Each par In {({"U-1", "1000"}), ({"U-2", "500"})}
+                Klik(u.btnNovi)
+                u.txtBroj.Text = par(0)
+                u.rgVrsta.SelectedIndex = 0
+                u.cboVrstaPosla.EditValue = 1S
+                u.txtPartner.Text = "R1"
+                NapustiPolje(u.txtPartner)
+                u.txtObrJed.Text = "1"
+                NapustiPolje(u.txtObrJed)
+                u.ceBruto.EditValue = CDec(par(1))
+                NapustiPolje(u.ceBruto)
+                Klik(u.btnSnimi)
+            Next
+            Klik(u.btnNovi)
+            u.txtBroj.Text = "U-3"
+            u.ceBruto.EditValue = 300D
+            NapustiPolje(u.ceBruto)
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(u.btnSnimi)))
+            Klik(u.btnIzlaz)
+            u.Close()
+            Dim ponovo = Pokreni(Of UgovoriODForm)(f, f.rpPLACE, f.btnPLAUgovori)
+            Dim dt = CType(ponovo.GCC.DataSource, DataTable)
+            Assert.Equal({"U-1", "U-2"}, dt.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("UG_BROJ"))).ToArray())
+            Assert.Equal("Marko Markovic", dt.Rows(0)("Partner"))
+            Assert.True(CDec(dt.Rows(0)("UG_NETO")) > CDec(dt.Rows(1)("UG_NETO")))
+            Assert.True(CDec(dt.Rows(1)("UG_NETO")) > 0D)
+        End Using
+    End Sub
+
 End Class
