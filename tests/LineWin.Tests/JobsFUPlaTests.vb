@@ -158,24 +158,29 @@ Public Class JobsFUPlaTests
         Assert.Equal({"4300", "4310"}, ponovo.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("PLD_KONTOO"))).ToArray())
     End Sub
 
-    ''' <summary>A worker saved through the partner list's own service-client save, and a cost centre through its screen (SIF page), both read back into the caches.</summary>
-    Private Shared Sub NapraviRadnikaIObrJed(ByVal f As MainForm, ByVal sifra As String, ByVal naziv As String, ByVal oj As String, ByVal ojNaziv As String)
+    ''' <summary>A partner (tip 254 a company, 256 a worker) saved through the partner list's own service-client save and read back into the cache.</summary>
+    Private Shared Sub NapraviPartnera(ByVal sifra As String, ByVal naziv As String, ByVal tip As Integer)
         classPartneri.QueuePartneri(1)
-        classObrJed.QueueObrJed(1)
         Dim p = classPartneri.cachePartneri.NewRow
-        p("P_SIFRA") = sifra : p("P_NAZIV") = naziv : p("P_TIP") = 256 : p("P_Aktivno") = 1
+        p("P_SIFRA") = sifra : p("P_NAZIV") = naziv : p("P_TIP") = tip : p("P_Aktivno") = 1
         Dim cp As New classPartneri()
         cp.SnimiAsync(True, p)
+        Assert.True(SacekajDok(Function()
+                                   classPartneri.QueuePartneri(1)
+                                   Return classPartneri.cachePartneri.Rows.Find(sifra) IsNot Nothing
+                               End Function))
+    End Sub
+
+    ''' <summary>A worker saved through the partner list's own service-client save, and a cost centre through its screen (SIF page), both read back into the caches.</summary>
+    Private Shared Sub NapraviRadnikaIObrJed(ByVal f As MainForm, ByVal sifra As String, ByVal naziv As String, ByVal oj As String, ByVal ojNaziv As String)
+        NapraviPartnera(sifra, naziv, 256)
+        classObrJed.QueueObrJed(1)
         Dim o = Pokreni(Of ObrJedForm)(f, f.rpSIF, f.SIFObracunskeJedinice)
         Klik(o.btnNovi)
         o.txtOJ_ID.Text = oj
         o.txtOJ_NAZIV.Text = ojNaziv
         o.LookUpGrad.EditValue = 1
         Klik(o.btnPrintaj)
-        Assert.True(SacekajDok(Function()
-                                   classPartneri.QueuePartneri(1)
-                                   Return classPartneri.cachePartneri.Rows.Count > 0
-                               End Function))
         Sacekaj(5)
         o.Close()
         classObrJed.QueueObrJed(1)
@@ -214,6 +219,35 @@ Public Class JobsFUPlaTests
             Assert.True(CDec(dt.Rows(0)("UG_NETO")) > CDec(dt.Rows(1)("UG_NETO")))
             Assert.True(CDec(dt.Rows(1)("UG_NETO")) > 0D)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub SalaryLoansSaveTwoAndWarnOfAMissingCreditor()
+        NapraviPartnera("B1", "Banka d.d.", 254)
+        NapraviPartnera("R1", "Marko Markovic", 256)
+        Using f As New MainForm
+            Dim k = Pokreni(Of PlateKreditiForm)(f, f.rpPLACE, f.btnPLAKrediti)
+            For Each par In {({"Stambeni kredit", "150"}), ({"Potrosacki kredit", "80"})}
+                Klik(k.btnNovi)
+                k.txtKreditor.Text = "B1"
+                NapustiPolje(k.txtKreditor)
+                k.txtZaposleni.Text = "R1"
+                NapustiPolje(k.txtZaposleni)
+                k.txtOpis.Text = par(0)
+                k.txtPozivNaBroj.Text = "123"
+                k.txtBrojRacuna.Text = "1610000012345678"
+                k.cePocetnoStanje.EditValue = 5000D
+                k.ceIznosRate.EditValue = CDec(par(1))
+                Klik(k.btnPrintaj)
+            Next
+            Klik(k.btnNovi)
+            k.txtOpis.Text = "Bez kreditora"
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(k.btnPrintaj)))
+        End Using
+        Dim ponovo = classPlateKrediti.PopulateGridSifrarnika()
+        Assert.Equal({"Stambeni kredit", "Potrosacki kredit"}, ponovo.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("KR_OPIS"))).ToArray())
+        Assert.Equal(80D, CDec(ponovo.Rows(1)("KR_IZNOSRATE")))
+        Assert.Equal("Banka d.d.", ponovo.Rows(0)("KREDITOR"))
     End Sub
 
 End Class
