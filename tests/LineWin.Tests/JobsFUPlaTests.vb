@@ -250,4 +250,32 @@ Public Class JobsFUPlaTests
         Assert.Equal("Banka d.d.", ponovo.Rows(0)("KREDITOR"))
     End Sub
 
+    <Fact>
+    Public Sub YearlyPayrollAndContractsViewsLoadTheirPeriod()
+        Using f As New MainForm
+            For Each par In {Tuple.Create(CObj(f.btnPLAGodisnji), 0, "Godisnji pregled plata"), Tuple.Create(CObj(f.btnPLAUgovGodisnji), 1, "Godisnji pregled ugovora")}
+                Dim g = Pokreni(Of PlateupitnaGodForm)(f, f.rpPLACE, par.Item1)
+                Assert.Equal(par.Item2, g.myPosiljalac)
+                Assert.Equal(par.Item3, g.Text)
+                g.txtRadnik.Text = "R1"
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(g.btnUcitaj)))
+                Assert.IsType(Of DataTable)(g.GCPregled.DataSource)
+                g.Close()
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OrderReturnListsLoadForServicesIncomingInvoicesAndFixedAssets()
+        Using f As New MainForm
+            For Each par In {Tuple.Create(CObj(f.rpFU), CObj(f.btnFUPovrat), 21), Tuple.Create(CObj(f.rpFU), CObj(f.btnPovratUlazneFakture), 61), Tuple.Create(CObj(f.rpSiS), CObj(f.btnSSPovrat), 5)}
+                Dim p = Pokreni(Of GKPovratNalogaForm)(f, par.Item1, par.Item2)
+                Assert.Equal(par.Item3, p.myPosiljalac)
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(p.btnUcitaj)))
+                Assert.IsType(Of DataTable)(p.GCNalozi.DataSource)
+                p.Close()
+            Next
+        End Using
+    End Sub
+
 End Class
