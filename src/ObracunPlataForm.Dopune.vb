@@ -27,6 +27,23 @@ Partial Public Class ObracunPlataForm
         End Select
     End Sub
 
+    ''' <summary>The payroll list, the lookups of the header panel (months, kinds of payment, bases) and the main view.</summary>
+    Private Sub ObracunPlataForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        isLoading = True
+        lookupPLZ_MJESEC.Properties.DataSource = classPlateZAG.GetMjeseci
+        lookupPLZ_MJESEC.Properties.ValueMember = "ID"
+        lookupPLZ_MJESEC.Properties.DisplayMember = "Tip"
+        lookupPLZ_MJESEC.Properties.Columns.Add(New DevExpress.XtraEditors.Controls.LookUpColumnInfo("Tip", "Tip", 100))
+        For Each VrstaIsplate As String In nizVrstaIsplata
+            cboVrstaIsplate.Properties.Items.Add(VrstaIsplate)
+        Next VrstaIsplate
+        PopulateLookUpOsnovica()
+        gcObracuni.DataSource = classPlateZAG.PopulateGridZag(myPRIKAZ)
+        LockSERVISWindow(0)
+        LockBasicWindow(0)
+        isLoading = False
+    End Sub
+
     ''' <summary>The employees' lines of one payroll (header PLZ_ID).</summary>
     Private Sub PopulateGridStavke(ByVal zaZagID As Integer)
         GCSta.DataSource = classPlateSTA.PopulateGrid(zaZagID)

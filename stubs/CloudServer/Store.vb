@@ -98,6 +98,7 @@ Public Class Store
         Dim vrsta = Razlozi(op.Name, porodica)
         ' Families the program reads under another name than it saves them.
         If porodica = "StalnaSredstva" Then porodica = "Stalna"
+        If op.Name = "PopulateGridZag" OrElse op.Name = "SnimiObracun" Then porodica = "ObracunPlata"
         Dim firma = ulaz.Where(Function(p) p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) >= 0 AndAlso TypeOf p.Value Is String).Select(Function(p) CStr(p.Value)).FirstOrDefault()
         If firma Is Nothing Then firma = ""
         ' The values sent (not the ByRef ones, which come back): scalars filter a read or a delete, and a save of scalars alone keeps them.

@@ -278,4 +278,25 @@ Public Class JobsFUPlaTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub PayrollCalculationSavesTwoMonthsAndWarnsOfAMissingMonth()
+        Using f As New MainForm
+            Dim o = Pokreni(Of ObracunPlataForm)(f, f.rpPLACE, f.btnPlateObracun)
+            For Each mjesec In {1S, 2S}
+                Klik(o.btnNovoZaglavlje)
+                o.txtPLZ_GODINA.Text = "2026"
+                o.lookupPLZ_MJESEC.EditValue = mjesec
+                o.cboVrstaIsplate.SelectedIndex = 0
+                Klik(o.btnSnimiZaglavlje)
+            Next
+            Klik(o.btnNovoZaglavlje)
+            o.txtPLZ_GODINA.Text = "2026"
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(o.btnSnimiZaglavlje)))
+            Assert.Equal(2, CType(o.gcObracuni.DataSource, DataTable).Rows.Count)
+        End Using
+        Dim ponovo = classPlateZAG.PopulateGridZag(0)
+        Assert.Equal({1S, 2S}, ponovo.Rows.Cast(Of DataRow).Select(Function(r) CShort(r("PLZ_MJESEC"))).ToArray())
+        Assert.Equal(184D, CDec(ponovo.Rows(0)("PLZ_FOND")))
+    End Sub
+
 End Class
