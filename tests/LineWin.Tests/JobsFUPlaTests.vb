@@ -299,4 +299,22 @@ Public Class JobsFUPlaTests
         Assert.Equal(184D, CDec(ponovo.Rows(0)("PLZ_FOND")))
     End Sub
 
+    <Fact>
+    Public Sub QuickCardsOfServicesAndFixedAssetsAskForACodeAndShowTheirCard()
+        Using f As New MainForm
+            For Each par In {Tuple.Create(CObj(f.rpFU), CObj(f.btnFUKarticaUsluge), "Usluga"), Tuple.Create(CObj(f.rpSiS), CObj(f.btnSSBrzaKartica), "StalnoSredstvo")}
+                Dim k = Pokreni(Of GKBrzaKarticaForm)(f, par.Item1, par.Item2)
+                Assert.Equal(par.Item3, k.NazivIzvjestaja())
+                Assert.Equal(1, ZatvoriPoruke(Sub() Klik(k.btnPrintaj)))
+                k.txtPartneri.Text = "100"
+                Dim prije = Application.OpenForms.Count
+                Klik(k.btnPrintaj)
+                Dim pregled = Application.OpenForms.Cast(Of Form)().Last()
+                Assert.Equal(prije + 1, Application.OpenForms.Count)
+                pregled.Close()
+                k.Close()
+            Next
+        End Using
+    End Sub
+
 End Class
