@@ -684,6 +684,11 @@ Partial Public Class POSForm
         If e.KeyCode = Keys.Enter Then IzmjeniProc()
     End Sub
 
+    ''' <summary>A closed till frees MainForm's single instance, so the ribbon opens it again (as POSFormV3 does).</summary>
+    Private Sub POSForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        fPOSKasa = Nothing
+    End Sub
+
     ''' <summary>The buyer's card, for users who may see the ledger (as on FaktureForm).</summary>
     Private Sub lbnKupac_Click(sender As Object, e As EventArgs) Handles lbnKupac.Click
         If GetUser.UserRights(gFirmaGUID).GK < 1 OrElse txtKupac.Text = "" Then Exit Sub

@@ -9,6 +9,11 @@ Partial Public Class TouchPOSForm
         mojPuniEkran = PuniEkran
     End Sub
 
+    ''' <summary>A closed till frees MainForm's single instance, so the ribbon opens it again (as POSFormV3 does).</summary>
+    Private Sub TouchPOSForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        fTouchPOS = Nothing
+    End Sub
+
     ''' <summary>Binds an empty bill to the grid: the columns of tblRMSta without its rows, as POSFormV3 does.</summary>
     Private Sub BindGridRacuna()
         GCRacun.DataSource = classRMOffLine.cachoRM.Tables("tblRMSta").Clone()
