@@ -64,6 +64,24 @@ Partial Public Class FaktureForm
         GodineIzVrijednosti(cboGodina.EditValue, TipGodine, GOD, GOD1)
     End Sub
 
+    ''' <summary>
+    ''' The warehouses of the screen's kind that the user has a right on, as KalkulacijeForm binds them:
+    ''' the first is focused and its headers load.
+    ''' </summary>
+    Private Sub PopulateTLV()
+        dtTLV = classSklad.PopulateSkladistaTLV(VrstaSkladista, True, -1)
+        dvTLV = dtTLV.DefaultView
+        dvTLV.Sort = "ID"
+        TLV.DataSource = dvTLV
+        TLV.ExpandAll()
+        If TLV.AllNodesCount > 1 Then
+            TLV.MoveNext()
+            _Konto = CShort(TLV.FocusedNode.GetDisplayText(tlvSKL_ID))
+            PostaviPravo(_Konto)
+            PopulateGridZagPrekoKlase()
+        End If
+    End Sub
+
     ''' <summary>Loads the invoice headers of the chosen period at once and focuses the first.</summary>
     Private Sub PopulateGridZaglavlja()
         SetHourGlass(True)
