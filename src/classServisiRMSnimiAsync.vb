@@ -57,12 +57,9 @@ Public Class classServisiRMSnimiAsync
     ''' <summary>Hands the outcome to the form's SnimiZagEnd (Zaglavlje) or SnimiStaEnd.</summary>
     Private Sub Javi(ByVal Zaglavlje As Boolean, ByVal OldID As Integer, ByVal NewID As Integer, ByVal Poruka As String)
         If _clientApp Is Nothing Then Exit Sub
-        Dim forma As Object = _clientApp
-        If Zaglavlje Then
-            _clientApp.Invoke(New MethodInvoker(Sub() forma.SnimiZagEnd(OldID, NewID, Poruka)))
-        Else
-            _clientApp.Invoke(New MethodInvoker(Sub() forma.SnimiStaEnd(OldID, NewID, Poruka)))
-        End If
+        ' The forms declare their SnimiZagEnd/SnimiStaEnd Friend, which a late-bound call does not reach.
+        Dim metoda = _clientApp.GetType().GetMethod(If(Zaglavlje, "SnimiZagEnd", "SnimiStaEnd"), Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
+        _clientApp.Invoke(New MethodInvoker(Sub() metoda.Invoke(_clientApp, New Object() {OldID, NewID, Poruka})))
     End Sub
 
     ''' <summary>

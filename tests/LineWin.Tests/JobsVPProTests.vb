@@ -64,11 +64,7 @@ Public Class JobsVPProTests
         Using f As New MainForm
             Pokreni(f)
             Dim n = Otvori(Of NormativiForm)(f, f.rpPRO, f.btnPRONormativi)
-            Console.WriteLine("vis " & n.Visible & " created " & n.IsHandleCreated)
-            SacekajDok(Function() n.GCZag.DataSource IsNot Nothing)
-            Console.WriteLine("ds " & (n.GCZag.DataSource IsNot Nothing))
-            Dim th = CType(GetType(NormativiForm).GetField("populateThread", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(n), Threading.Thread)
-            Console.WriteLine("thread " & If(th Is Nothing, "none", th.ThreadState.ToString()))
+            Assert.True(SacekajDok(Function() n.GCZag.DataSource IsNot Nothing))
             Klik(n.btnNovoZaglavlje)
             Assert.Equal(1, ZatvoriPoruke(Sub() Klik(n.btnSnimiZag)))
             Assert.True(Upisi(n.txtSifra2, "A1"))
