@@ -1,4 +1,5 @@
 Imports System.ComponentModel
+Imports System.IO
 Imports System.Reflection
 Imports System.Windows.Forms
 Imports LineWin
@@ -14,7 +15,8 @@ Public Class JobsVPProTests
 
     Public Sub New()
         Prijavi()
-        server = StandInServer()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, Skladista(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
         GL_ROBNO = 1
         GL_PRO = 1
     End Sub
@@ -22,6 +24,25 @@ Public Class JobsVPProTests
     Public Sub Dispose() Implements IDisposable.Dispose
         server.Stop()
     End Sub
+
+    ''' <summary>
+    ''' The company's warehouses as the server holds them (a wholesale, a retail and a production one, and an inactive
+    ''' wholesale one), with the signed-in user's rights on them: the program has no save of a warehouse (SkladForm
+    ''' only lists them), so they come with the server's data, a seed folder of its own.
+    ''' </summary>
+    Private Shared Function Skladista() As String
+        Dim folder = Path.Combine(Path.GetTempPath(), "j3seed_" & Process.GetCurrentProcess().Id)
+        Directory.CreateDirectory(folder)
+        Dim sklad As New Text.StringBuilder("<Sklad>")
+        Dim prava As New Text.StringBuilder("<SkladUserRights>")
+        For Each s In {({"1", "Veleprodaja centar", "1", "true"}), ({"2", "Prodavnica 1", "2", "true"}), ({"3", "Pogon proizvodnje", "3", "true"}), ({"4", "Veleprodaja stara", "1", "false"})}
+            sklad.AppendFormat("<tblSklad><SKL_ID>{0}</SKL_ID><SKL_NAZIV>{1}</SKL_NAZIV><SKL_VRSTA_SKLADISTA>{2}</SKL_VRSTA_SKLADISTA><SKL_AKTIVNO>{3}</SKL_AKTIVNO></tblSklad>", s(0), s(1), s(2), s(3))
+            prava.AppendFormat("<tblSkladUserRights><SUR_ID>{0}</SUR_ID><SUR_USERID>{1}</SUR_USERID><SUR_SKLADISTE>{0}</SUR_SKLADISTE><SUR_VRSTAPRAVA>3</SUR_VRSTAPRAVA></tblSkladUserRights>", s(0), GetUser.UserID)
+        Next
+        File.WriteAllText(Path.Combine(folder, "Sklad.xml"), sklad.Append("</Sklad>").ToString())
+        File.WriteAllText(Path.Combine(folder, "SkladUserRights.xml"), prava.Append("</SkladUserRights>").ToString())
+        Return folder
+    End Function
 
     ''' <summary>A code typed into a field and the field left, as a person leaves it (its Validating and Validated).</summary>
     Private Shared Function Upisi(ByVal ctl As Control, ByVal tekst As String) As Boolean
@@ -89,6 +110,20 @@ Public Class JobsVPProTests
             Assert.True(SacekajDok(Function() n.GVSta.RowCount = 2))
             Assert.Equal({"A2", "A3"}, Enumerable.Range(0, 2).Select(Function(i) CStr(n.GVSta.GetRowCellValue(i, n.colNOS_SIFRA))).OrderBy(Function(x) x).ToArray())
             n.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DefinicijaSkladistaListsTheWarehousesOfItsPage()
+        Using f As New MainForm
+            Pokreni(f)
+            For Each par In {Tuple.Create(CObj(f.rpVP), CObj(f.btnVPDefinicijaSkladista), {"Veleprodaja centar", "Veleprodaja stara"}),
+                             Tuple.Create(CObj(f.rpPRO), CObj(f.btnPRODefinicijaSkladista), {"Pogon proizvodnje"})}
+                Dim s = Otvori(Of SkladForm)(f, par.Item1, par.Item2)
+                Assert.True(SacekajDok(Function() s.GView.RowCount = par.Item3.Length))
+                Assert.Equal(par.Item3, Enumerable.Range(0, s.GView.RowCount).Select(Function(i) CStr(s.GView.GetRowCellValue(i, "SKL_NAZIV"))).ToArray())
+                s.Close()
+            Next
         End Using
     End Sub
 
