@@ -19,7 +19,7 @@ Public Class Store
     Private Shared ReadOnly Citanja As String() = {"Get", "Load", "Refresh", "Grid", "Lista", "Populate", "Popis", "Read", "Ucitaj", "Vrati", "Prikazi", "Show", "Daj", "Select"}
     ' Families whose save and read the contracts name apart (Snimi_Artikal and Refresh_Artikli): one kept family.
     Private Shared ReadOnly IstaPorodica As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase) From {
-        {"Artikal", "Artikli"}, {"GridNormativiZag", "ZagNormativi"}, {"GridNormativiSta", "StaNormativi"}}
+        {"Artikal", "Artikli"}, {"GridNormativiZag", "ZagNormativi"}, {"GridNormativiSta", "StaNormativi"}, {"Cijena", "SkladCijene_Stream"}}
 
     ' company -> family -> kept data
     Private ReadOnly _podaci As New Dictionary(Of String, Dictionary(Of String, DataSet))(StringComparer.OrdinalIgnoreCase)
@@ -77,7 +77,9 @@ Public Class Store
         Dim ds As DataSet = Nothing
         If Not porodice.TryGetValue(porodica, ds) Then
             If Not napravi Then Return If(firma = "", Nothing, Kept("", porodica, False))
-            ds = New DataSet(porodica)
+            ' A company's first save of a family starts from what every company is seeded with.
+            Dim zajednicki = If(firma = "", Nothing, Kept("", porodica, False))
+            ds = If(zajednicki Is Nothing, New DataSet(porodica), zajednicki.Copy())
             porodice.Add(porodica, ds)
         End If
         Return ds
@@ -213,7 +215,9 @@ Public Class Store
                 noviKljucevi(imeKljuca & "|" & Convert.ToString(kljuc)) = brojac
                 kljuc = brojac
             End If
-            Dim postojeci = If(IsDBNull(kljuc), Nothing, t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x(0)) = Convert.ToString(kljuc)))
+            ' A table keyed by more than one column (a price: warehouse and article) matches on all of them.
+            Dim pk = If(ulaz.PrimaryKey.Length > 1, ulaz.PrimaryKey, t.PrimaryKey).Select(Function(c) c.ColumnName).ToArray()
+            Dim postojeci = If(IsDBNull(kljuc), Nothing, t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) If(pk.Length > 1, pk.All(Function(c) Convert.ToString(x(c)) = Convert.ToString(r(c))), Convert.ToString(x(0)) = Convert.ToString(kljuc))))
             Dim novi = If(postojeci, t.NewRow())
             For Each c As DataColumn In ulaz.Columns
                 If Not t.Columns.Contains(c.ColumnName) Then Continue For

@@ -39,6 +39,12 @@ Public Class JobsVPProTests
             sklad.AppendFormat("<tblSklad><SKL_ID>{0}</SKL_ID><SKL_NAZIV>{1}</SKL_NAZIV><SKL_VRSTA_SKLADISTA>{2}</SKL_VRSTA_SKLADISTA><SKL_AKTIVNO>{3}</SKL_AKTIVNO></tblSklad>", s(0), s(1), s(2), s(3))
             prava.AppendFormat("<tblSkladUserRights><SUR_ID>{0}</SUR_ID><SUR_USERID>{1}</SUR_USERID><SUR_SKLADISTE>{0}</SUR_SKLADISTE><SUR_VRSTAPRAVA>3</SUR_VRSTAPRAVA></tblSkladUserRights>", s(0), GetUser.UserID)
         Next
+        ' The prices of the articles in the warehouses, which the calculations leave there.
+        Dim cijene As New Text.StringBuilder("<SkladCijene_Stream>")
+        For Each c In {({"1", "A1", "2", "3", "4"}), ({"1", "A2", "8", "10", "12"}), ({"3", "A1", "1", "2", "3"})}
+            cijene.AppendFormat("<tblSkladCijene><SKC_SKLADISTE>{0}</SKC_SKLADISTE><SKC_SIFRA>{1}</SKC_SIFRA><SKC_NC>{2}</SKC_NC><SKC_CIJENABEZ>{3}</SKC_CIJENABEZ><SKC_CIJENASA>{4}</SKC_CIJENASA><SKC_AKTIVNO>true</SKC_AKTIVNO><SKC_MINKOL>0</SKC_MINKOL><SKC_MAXKOL>0</SKC_MAXKOL><SKC_HAPPYHOUR>0</SKC_HAPPYHOUR><SKC_WEB_IDE>false</SKC_WEB_IDE><SKC_POS_APOTEKACIJENABEZ>0</SKC_POS_APOTEKACIJENABEZ><SKC_POS_UDIOZAVODA>0</SKC_POS_UDIOZAVODA><SKC_MINMARZA>0</SKC_MINMARZA><SKC_OPIS></SKC_OPIS></tblSkladCijene>", c)
+        Next
+        File.WriteAllText(Path.Combine(folder, "SkladCijene_Stream.xml"), cijene.Append("</SkladCijene_Stream>").ToString())
         File.WriteAllText(Path.Combine(folder, "Sklad.xml"), sklad.Append("</Sklad>").ToString())
         File.WriteAllText(Path.Combine(folder, "SkladUserRights.xml"), prava.Append("</SkladUserRights>").ToString())
         Return folder
@@ -51,6 +57,30 @@ Public Class JobsVPProTests
         GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, New Object() {e})
         If Not e.Cancel Then GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, New Object() {EventArgs.Empty})
         Return Not e.Cancel
+    End Function
+
+    Private Shared Function Tekst(ByVal c As Control) As String
+        Return String.Join("|", c.Controls.Cast(Of Control)().Select(Function(x) x.Text & " " & Tekst(x)))
+    End Function
+
+    ''' <summary>Runs the action and closes each modal window it opens; gives their texts (caption and labels).</summary>
+    Private Shared Function Poruke(ByVal poziv As Action) As List(Of String)
+        Dim tekstovi As New List(Of String)
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   For Each m As Form In Application.OpenForms
+                                       If m.Modal Then
+                                           tekstovi.Add(m.Text & "|" & Tekst(m) & "|" & CStr(m.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(m)))
+                                           m.Close()
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+            t.Start()
+            poziv()
+            t.Stop()
+        End Using
+        Return tekstovi
     End Function
 
     ''' <summary>The articles the documents name, saved through the program's article save and loaded into its list.</summary>
@@ -124,6 +154,31 @@ Public Class JobsVPProTests
                 Assert.Equal(par.Item3, Enumerable.Range(0, s.GView.RowCount).Select(Function(i) CStr(s.GView.GetRowCellValue(i, "SKL_NAZIV"))).ToArray())
                 s.Close()
             Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CjenovnikChangesAWholesalePriceAndShowsEachPagesWarehouses()
+        Artikli()
+        Using f As New MainForm
+            Pokreni(f)
+            Dim c = Otvori(Of CjenovnikForm)(f, f.rpVP, f.btnVPCjenovnik)
+            Assert.True(SacekajDok(Function() c.GView.RowCount = 2))
+            c.GView.FocusedRowHandle = c.GView.LocateByValue(0, c.colSKC_SIFRA, "A2")
+            Assert.Empty(Poruke(Sub() Klik(c.btnIzmjeni)))
+            Assert.Equal(8D, CDec(c.ceNC.EditValue))
+            c.ceNC.EditValue = 9D
+            c.ceCijenaBez.EditValue = 12D
+            Assert.Empty(Poruke(Sub() Klik(c.btnPrintaj)))
+            c.Close()
+            classCjenovnik.QueueSkladCijene_Stream(1)
+            Dim red = classCjenovnik.cacheSkladCijene.Rows.Find(New Object() {1, "A2"})
+            Assert.Equal(12D, CDec(red("SKC_CIJENABEZ")))
+            Assert.Equal(3D, CDec(classCjenovnik.cacheSkladCijene.Rows.Find(New Object() {1, "A1"})("SKC_CIJENABEZ")))
+            Dim p = Otvori(Of CjenovnikForm)(f, f.rpPRO, f.btnPROCjenovnik)
+            Assert.True(SacekajDok(Function() p.GView.RowCount = 1))
+            Assert.Equal(2D, CDec(p.GView.GetRowCellValue(0, p.colSKC_CIJENABEZ)))
+            p.Close()
         End Using
     End Sub
 
