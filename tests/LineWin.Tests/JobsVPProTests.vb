@@ -104,6 +104,12 @@ Public Class JobsVPProTests
         gAutoLoginKorisnik = "admin"
         gAutoLoginPassword = "admin123"
         ZatvoriPoruke(Sub() f.Show())
+        ' The start takes the warehouses, prices and articles from the files it kept on an earlier start, if any;
+        ' the program's full refresh of those lists brings what the server holds now.
+        classSklad.QueueSklad(1)
+        classSklad.QueueSkladUserRights(1)
+        classCjenovnik.QueueSkladCijene_Stream(1)
+        classArtikal.QueueArtikli(1)
         GL_ROBNO = 1
         GL_PRO = 1
         f.DefinicijaPravaPoLicenci()
