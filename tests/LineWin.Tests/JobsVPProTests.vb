@@ -17,12 +17,12 @@ Public Class JobsVPProTests
         Prijavi()
         server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, Skladista(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
         server.Start()
-        GL_ROBNO = 1
-        GL_PRO = 1
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         server.Stop()
+        GL_ROBNO = 0
+        GL_PRO = 0
     End Sub
 
     ''' <summary>
@@ -31,7 +31,7 @@ Public Class JobsVPProTests
     ''' only lists them), so they come with the server's data, a seed folder of its own.
     ''' </summary>
     Private Shared Function Skladista() As String
-        Dim folder = Path.Combine(Path.GetTempPath(), "j3seed_" & Process.GetCurrentProcess().Id)
+        Dim folder = Path.Combine(Path.GetTempPath(), "LineWin.Tests.VPPro_" & Process.GetCurrentProcess().Id)
         Directory.CreateDirectory(folder)
         Dim sklad As New Text.StringBuilder("<Sklad>")
         Dim prava As New Text.StringBuilder("<SkladUserRights>")
@@ -57,30 +57,6 @@ Public Class JobsVPProTests
         GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, New Object() {e})
         If Not e.Cancel Then GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, New Object() {EventArgs.Empty})
         Return Not e.Cancel
-    End Function
-
-    Private Shared Function Tekst(ByVal c As Control) As String
-        Return String.Join("|", c.Controls.Cast(Of Control)().Select(Function(x) x.Text & " " & Tekst(x)))
-    End Function
-
-    ''' <summary>Runs the action and closes each modal window it opens; gives their texts (caption and labels).</summary>
-    Private Shared Function Poruke(ByVal poziv As Action) As List(Of String)
-        Dim tekstovi As New List(Of String)
-        Using t As New Timer With {.Interval = 100}
-            AddHandler t.Tick, Sub()
-                                   For Each m As Form In Application.OpenForms
-                                       If m.Modal Then
-                                           tekstovi.Add(m.Text & "|" & Tekst(m) & "|" & CStr(m.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(m)))
-                                           m.Close()
-                                           Exit For
-                                       End If
-                                   Next
-                               End Sub
-            t.Start()
-            poziv()
-            t.Stop()
-        End Using
-        Return tekstovi
     End Function
 
     ''' <summary>The articles the documents name, saved through the program's article save and loaded into its list.</summary>
@@ -171,11 +147,11 @@ Public Class JobsVPProTests
             Dim c = Otvori(Of CjenovnikForm)(f, f.rpVP, f.btnVPCjenovnik)
             Assert.True(SacekajDok(Function() c.GView.RowCount = 2))
             c.GView.FocusedRowHandle = c.GView.LocateByValue(0, c.colSKC_SIFRA, "A2")
-            Assert.Empty(Poruke(Sub() Klik(c.btnIzmjeni)))
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(c.btnIzmjeni)))
             Assert.Equal(8D, CDec(c.ceNC.EditValue))
             c.ceNC.EditValue = 9D
             c.ceCijenaBez.EditValue = 12D
-            Assert.Empty(Poruke(Sub() Klik(c.btnPrintaj)))
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(c.btnPrintaj)))
             c.Close()
             classCjenovnik.QueueSkladCijene_Stream(1)
             Dim red = classCjenovnik.cacheSkladCijene.Rows.Find(New Object() {1, "A2"})
