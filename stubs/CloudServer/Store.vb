@@ -16,6 +16,8 @@ Public Class Store
 
     Private Shared ReadOnly Brisanja As String() = {"Obrisi", "Brisi", "Delete", "Remove", "Izbrisi"}
     Private Shared ReadOnly Snimanja As String() = {"Snimi", "Save", "Insert", "Update", "Izmjeni", "Dodaj", "Add", "Set", "Upisi", "Kreiraj", "Create", "Spremi", "Razmjena"}
+    ' Families whose save and read operations name them differently (Snimi_VrstaNaloga, Refresh_VrsteNaloga).
+    Private Shared ReadOnly IstePorodice As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase) From {{"VrstaNaloga", "VrsteNaloga"}}
     Private Shared ReadOnly Citanja As String() = {"Get", "Load", "Refresh", "Grid", "Lista", "Populate", "Popis", "Read", "Ucitaj", "Vrati", "Prikazi", "Show", "Daj", "Select"}
 
     ' company -> family -> kept data
@@ -96,6 +98,7 @@ Public Class Store
         End If
         Dim porodica As String = Nothing
         Dim vrsta = Razlozi(op.Name, porodica)
+        If IstePorodice.ContainsKey(porodica) Then porodica = IstePorodice(porodica)
         Dim firma = ulaz.Where(Function(p) p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) >= 0 AndAlso TypeOf p.Value Is String).Select(Function(p) CStr(p.Value)).FirstOrDefault()
         If firma Is Nothing Then firma = ""
         ' The values sent (not the ByRef ones, which come back): scalars filter a read or a delete, and a save of scalars alone keeps them.

@@ -1,3 +1,4 @@
+Imports System.Windows.Forms
 Imports LineWin
 
 ' The jobs of the SIF page's first group (rpgSIF) as the program runs them: the ribbon click of MainForm opens
@@ -21,7 +22,7 @@ Public Class JobsSifTests
     Public Sub KontniPlanSavesTwoAccountsAndWarnsOfAnEmptyCode()
         classKonta.QueueKonta(1)
         Using f As New MainForm
-            Dim k = Otvori(Of KontniPlanForm)(f, f.rpSIF, f.SIFKontniPlan)
+            Dim k = OtvoriSa(Of KontniPlanForm)(f, f.rpSIF, f.SIFKontniPlan)
             For Each par In {({"2020", "Kupci u zemlji"}), ({"4320", "Dobavljaci u zemlji"})}
                 Klik(k.btnNovi)
                 k.txtK_KONTO.Text = par(0)
@@ -38,6 +39,238 @@ Public Class JobsSifTests
         classKonta.QueueKonta(1)
         Assert.Equal("Kupci u zemlji", classKonta.cacheKonta.Rows.Find("2020")("K_OPISKONTA"))
         Assert.Equal("Dobavljaci u zemlji", classKonta.cacheKonta.Rows.Find("4320")("K_OPISKONTA"))
+    End Sub
+
+    Private Shared Function OtvoriSa(Of T As Form)(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As T
+        ' The page is a top menu; after the language items its caption may also name a group of another page.
+        Dim stranica = CType(f.RibonAplikacije, MenuStrip).Items.OfType(Of ToolStripMenuItem)().First(Function(m) m.Text = strana.Text)
+        Dim stavka = stranica.DropDownItems.OfType(Of ToolStripMenuItem)().SelectMany(Function(g) g.DropDownItems.OfType(Of ToolStripItem)().Concat(g.DropDownItems.OfType(Of ToolStripMenuItem)().SelectMany(Function(m) m.DropDownItems.OfType(Of ToolStripItem)()))).First(Function(i) i.Text = komanda.Caption)
+        stavka.PerformClick()
+        Return f.MdiChildren.OfType(Of T)().Single()
+    End Function
+
+    ''' <summary>
+    ''' The main window as the program starts it for the signed-in user (the sign-in window keeps the company,
+    ''' the code lists load); a screen it opens loads only once it is shown.
+    ''' </summary>
+    Private Shared Function Glavna() As MainForm
+        gAutoLoginKorisnik = "admin"
+        gAutoLoginPassword = "admin123"
+        Dim f As New MainForm
+        ZatvoriPoruke(Sub() f.Show())
+        Return f
+    End Function
+
+    ''' <summary>The value of a column in the row of a code list whose column kljuc holds id, or Nothing.</summary>
+    Private Shared Function Polje(ByVal t As DataTable, ByVal kljuc As String, ByVal id As Object, ByVal kolona As String) As Object
+        Dim r = t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x(kljuc)) = Convert.ToString(id))
+        Return If(r Is Nothing, Nothing, r(kolona))
+    End Function
+
+    <Fact>
+    Public Sub ObracunskeJediniceSavesTwoUnitsAndWarnsOfAnEmptyName()
+        classObrJed.QueueObrJed(1)
+        Using f = Glavna()
+            Dim o = OtvoriSa(Of ObrJedForm)(f, f.rpSIF, f.SIFObracunskeJedinice)
+            For Each par In {({"MP1", "Prodavnica 1"}), ({"VP1", "Veleprodaja"})}
+                Klik(o.btnNovi)
+                o.txtOJ_ID.Text = par(0)
+                o.txtOJ_NAZIV.Text = par(1)
+                o.LookUpGrad.EditValue = 1
+                Klik(o.btnPrintaj)
+            Next
+            Klik(o.btnNovi)
+            o.txtOJ_ID.Text = "MP2"
+            o.LookUpGrad.EditValue = 1
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(o.btnPrintaj)))
+            Klik(o.btnIzlaz)
+            Assert.Equal(2, o.GView.RowCount)
+            Sacekaj()
+        End Using
+        classObrJed.QueueObrJed(1)
+        Assert.Equal("Prodavnica 1", Polje(classObrJed.cacheObrJed, "OJ_ID", "MP1", "OJ_NAZIV"))
+        Assert.Equal("Veleprodaja", Polje(classObrJed.cacheObrJed, "OJ_ID", "VP1", "OJ_NAZIV"))
+        Assert.Null(Polje(classObrJed.cacheObrJed, "OJ_ID", "MP2", "OJ_NAZIV"))
+    End Sub
+
+    <Fact>
+    Public Sub VrsteNalogaSavesTwoKinds()
+        classVrsteNaloga.QueueVrsteNaloga(1)
+        Using f = Glavna()
+            Dim v = OtvoriSa(Of VrsteNalogaForm)(f, f.rpSIF, f.SIFVrsteNaloga)
+            For Each par In {({"UF", "Ulazne fakture"}), ({"IF", "Izlazne fakture"})}
+                Klik(v.btnNovi)
+                Dim red = CType(v.GCUredi.DataSource, DataTable).Rows(0)
+                red("VN") = par(0)
+                red("VN_NAZIV") = par(1)
+                Klik(v.btnSnimi)
+            Next
+            Assert.Equal(2, v.GVLista.RowCount)
+            Sacekaj()
+        End Using
+        classVrsteNaloga.QueueVrsteNaloga(1)
+        Assert.Equal("Ulazne fakture", Polje(classVrsteNaloga.cacheVrsteNaloga, "VN", "UF", "VN_NAZIV"))
+        Assert.Equal("Izlazne fakture", Polje(classVrsteNaloga.cacheVrsteNaloga, "VN", "IF", "VN_NAZIV"))
+    End Sub
+
+    <Fact>
+    Public Sub OpisiKnjizenjaSavesTwoDescriptionsAndWarnsOfAnEmptyOne()
+        classOpisiKnjizenja.QueueOpisi(1)
+        Using f = Glavna()
+            Dim o = OtvoriSa(Of OpisiKnjizenjaForm)(f, f.rpSIF, f.SIFOpisiKnjizenja)
+            For Each opis In {"Placanje dobavljacu", "Naplata od kupca"}
+                Klik(o.btnNovi)
+                o.txtOpisKnjizenja.Text = opis
+                Klik(o.btnPrintaj)
+            Next
+            Klik(o.btnNovi)
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(o.btnPrintaj)))
+            Klik(o.btnIzlaz)
+            Sacekaj()
+        End Using
+        classOpisiKnjizenja.QueueOpisi(1)
+        Dim opisi = classOpisiKnjizenja.cacheOpisi.Rows.Cast(Of DataRow)().Select(Function(r) Convert.ToString(r("OP_OPIS"))).ToList()
+        Assert.Equal(2, opisi.Count)
+        Assert.Contains("Placanje dobavljacu", opisi)
+        Assert.Contains("Naplata od kupca", opisi)
+    End Sub
+
+    <Fact>
+    Public Sub NapomeneSavesTwoRemarksAndWarnsOfAnEmptyOne()
+        classNapomene.QueueNapomene(1)
+        Using f = Glavna()
+            Dim n = OtvoriSa(Of NapomeneForm)(f, f.rpSIF, f.SIFNapomene)
+            For Each tekst In {"Placanje u roku 15 dana", "Roba se ne vraca"}
+                Klik(n.btnNovi)
+                n.txtNAP_TEXT.Text = tekst
+                Klik(n.btnPrintaj)
+            Next
+            Klik(n.btnNovi)
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(n.btnPrintaj)))
+            Klik(n.btnIzlaz)
+            Sacekaj()
+        End Using
+        classNapomene.QueueNapomene(1)
+        Dim napomene = classNapomene.cacheNapomene.Rows.Cast(Of DataRow)().Select(Function(r) Convert.ToString(r("NAP_TEXT"))).ToList()
+        Assert.Equal(2, napomene.Count)
+        Assert.Contains("Roba se ne vraca", napomene)
+    End Sub
+
+    <Fact>
+    Public Sub TarifeSavesTwoRates()
+        classTarife.QueueTarife(1)
+        Using f = Glavna()
+            Dim t = OtvoriSa(Of TarifeForm)(f, f.rpSIF, f.SIFTarife)
+            For Each par In {({"T1", "PDV 17%", "17"}), ({"T0", "Oslobodjeno", "0"})}
+                Klik(t.btnNovi)
+                Dim red = CType(t.GCUredi.DataSource, DataTable).Rows(0)
+                red("TAR_BROJ") = par(0)
+                red("TAR_NAZIV") = par(1)
+                red("TAR_POSTO") = CDec(par(2))
+                Klik(t.btnSnimi)
+            Next
+            Assert.Equal(2, t.GVLista.RowCount)
+            Sacekaj()
+        End Using
+        classTarife.QueueTarife(1)
+        Assert.Equal(17D, CDec(Polje(classTarife.cacheTarife, "TAR_BROJ", "T1", "TAR_POSTO")))
+        Assert.Equal("Oslobodjeno", Polje(classTarife.cacheTarife, "TAR_BROJ", "T0", "TAR_NAZIV"))
+    End Sub
+
+    <Fact>
+    Public Sub TroskoviSavesTwoCosts()
+        classTroskovi.QueueTroskovi(1)
+        Using f = Glavna()
+            Dim t = OtvoriSa(Of TroskoviForm)(f, f.rpSIF, f.SIFTroskovi)
+            For Each naziv In {"Prevoz", "Carina"}
+                Klik(t.btnNovi)
+                CType(t.GCUredi.DataSource, DataTable).Rows(0)("TRO_NAZIV") = naziv
+                Klik(t.btnSnimi)
+            Next
+            Sacekaj()
+        End Using
+        classTroskovi.QueueTroskovi(1)
+        Dim nazivi = classTroskovi.cacheTroskovi.Rows.Cast(Of DataRow)().Select(Function(r) Convert.ToString(r("TRO_NAZIV"))).ToList()
+        Assert.Equal({"Carina", "Prevoz"}, nazivi.OrderBy(Function(x) x))
+        Assert.Equal(2, classTroskovi.cacheTroskovi.Rows.Cast(Of DataRow)().Select(Function(r) r("TRO_ID")).Distinct().Count())
+    End Sub
+
+    <Fact>
+    Public Sub KursneListeSavesTwoRatesAndWarnsOfAMissingCurrency()
+        classKursnaLista.QueueKursnaLista(1)
+        Using f = Glavna()
+            Dim k = OtvoriSa(Of KursnaListaForm)(f, f.rpSIF, f.SIFKursneListe)
+            For Each par In {({"EUR", "1.95583"}), ({"USD", "1.80"})}
+                Klik(k.btnNovi)
+                k.lueKL_VALUTA.EditValue = par(0)
+                k.seKL_KURS.EditValue = Decimal.Parse(par(1), Globalization.CultureInfo.InvariantCulture)
+                Assert.True(k.Snimi())
+            Next
+            Klik(k.btnNovi)
+            Dim ok As Boolean = True
+            Assert.Equal(1, ZatvoriPoruke(Sub() ok = k.Snimi()))
+            Assert.False(ok)
+            Sacekaj()
+        End Using
+        classKursnaLista.QueueKursnaLista(1)
+        Assert.Equal(1.95583D, CDec(Polje(classKursnaLista.cacheKursnaLista, "KL_VALUTA", "EUR", "KL_KURS")))
+        Assert.Equal(1.8D, CDec(Polje(classKursnaLista.cacheKursnaLista, "KL_VALUTA", "USD", "KL_KURS")))
+    End Sub
+
+    <Fact>
+    Public Sub CarinskeTarifeSavesTwoCodesAndWarnsOfAnEmptyName()
+        classCarinskeTarife.QueueCarinskeTarife(1)
+        Using f = Glavna()
+            Dim c = OtvoriSa(Of CarinskeTarifeForm)(f, f.rpSIF, f.SIFCarinskeTarife)
+            For Each par In {({"8471", "Racunari", "5"}), ({"6403", "Obuca", "10"})}
+                Klik(c.btnNovi)
+                c.txtCT_ID.Text = par(0)
+                c.txtCT_NAZIV.Text = par(1)
+                c.ceCT_STOPA.EditValue = CDec(par(2))
+                Klik(c.btnPrintaj)
+            Next
+            Klik(c.btnNovi)
+            c.txtCT_ID.Text = "9999"
+            c.ceCT_STOPA.EditValue = 1D
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(c.btnPrintaj)))
+            Klik(c.btnIzlaz)
+            Sacekaj()
+        End Using
+        classCarinskeTarife.QueueCarinskeTarife(1)
+        Assert.Equal("Racunari", Polje(classCarinskeTarife.cacheCarinskeTarife, "CT_ID", "8471", "CT_NAZIV"))
+        Assert.Equal(10D, CDec(Polje(classCarinskeTarife.cacheCarinskeTarife, "CT_ID", "6403", "CT_STOPA")))
+        Assert.Null(Polje(classCarinskeTarife.cacheCarinskeTarife, "CT_ID", "9999", "CT_NAZIV"))
+    End Sub
+
+    <Fact>
+    Public Sub PartneriSavesTwoPartnersAndWarnsOfAMissingJib()
+        classPartneri.QueuePartneri(1)
+        Using f = Glavna()
+            Dim p = OtvoriSa(Of PartneriForm)(f, f.rpSIF, f.SIFPartneri)
+            For Each par In {({"K001", "Kupac d.o.o.", "4200000000001"}), ({"D001", "Dobavljac d.o.o.", "4200000000002"})}
+                Klik(p.btnNovi)
+                p.txtSifra.Text = par(0)
+                p.txtNaziv.Text = par(1)
+                p.txtJIB.Text = par(2)
+                p.LookUpGrad.EditValue = 1
+                p.txtAdresa.Text = "Titova 1"
+                p.txtZIP.Text = "71000"
+                Klik(p.btnPrintaj)
+            Next
+            Klik(p.btnNovi)
+            p.txtSifra.Text = "K002"
+            p.txtNaziv.Text = "Bez JIB-a"
+            p.LookUpGrad.EditValue = 1
+            p.txtAdresa.Text = "Titova 2"
+            p.txtZIP.Text = "71000"
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(p.btnPrintaj)))
+            Klik(p.btnIzlaz)
+            Sacekaj()
+        End Using
+        classPartneri.QueuePartneri(1)
+        Assert.Equal("Kupac d.o.o.", Polje(classPartneri.cachePartneri, "P_SIFRA", "K001", "P_NAZIV"))
+        Assert.Equal("4200000000002", Polje(classPartneri.cachePartneri, "P_SIFRA", "D001", "P_JIB"))
+        Assert.Null(Polje(classPartneri.cachePartneri, "P_SIFRA", "K002", "P_NAZIV"))
     End Sub
 
 End Class

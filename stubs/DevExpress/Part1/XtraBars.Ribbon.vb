@@ -33,7 +33,17 @@ Namespace DevExpress.XtraBars.Ribbon
         Friend MenuItem As ToolStripMenuItem
 
         Public ReadOnly Property ItemLinks As New BarItemLinkCollection
-        Public Property Text As String = ""
+        Private _text As String = ""
+        ' The menu shows the current caption, which the program sets from its language items.
+        Public Property Text As String
+            Get
+                Return _text
+            End Get
+            Set(value As String)
+                _text = value
+                If MenuItem IsNot Nothing Then MenuItem.Text = value
+            End Set
+        End Property
         Public Property Name As String
         Public Property CaptionButtonVisible As DefaultBoolean
         Public Property AllowTextClipping As Boolean = True
@@ -74,7 +84,17 @@ Namespace DevExpress.XtraBars.Ribbon
         Friend MenuItem As ToolStripMenuItem
 
         Public ReadOnly Property Groups As New RibbonPageGroupCollection
-        Public Property Text As String = ""
+        Private _text As String = ""
+        ' The menu shows the current caption, which the program sets from its language items.
+        Public Property Text As String
+            Get
+                Return _text
+            End Get
+            Set(value As String)
+                _text = value
+                If MenuItem IsNot Nothing Then MenuItem.Text = value
+            End Set
+        End Property
         Public Property Name As String
 
         Public Property Visible As Boolean
