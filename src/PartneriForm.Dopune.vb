@@ -132,10 +132,12 @@ Partial Public Class PartneriForm
         End If
     End Sub
 
-    ''' <summary>Empties the editor panel for a new partner: every editor blank, active, a legal entity.</summary>
+    ''' <summary>Empties the editor panel for a new partner: every editor blank (numbers 0, which Snimi stores), active, a legal entity.</summary>
     Private Sub ClearFields(ByVal kontejner As Control)
         For Each c As Control In kontejner.Controls
-            If TypeOf c Is DevExpress.XtraEditors.TextEdit Then
+            If TypeOf c Is DevExpress.XtraEditors.CalcEdit OrElse TypeOf c Is DevExpress.XtraEditors.SpinEdit Then
+                CType(c, DevExpress.XtraEditors.TextEdit).EditValue = 0D
+            ElseIf TypeOf c Is DevExpress.XtraEditors.TextEdit Then
                 CType(c, DevExpress.XtraEditors.TextEdit).EditValue = Nothing
             Else
                 ClearFields(c)

@@ -68,6 +68,8 @@ Public Class TroskoviForm
         If dtUredi Is Nothing OrElse dtUredi.Rows.Count = 0 Then Return False
         Dim red As DataRow = RedUKesu(Cache(), dtUredi.Rows(0), isNovi, "TRO_ID")
         If red Is Nothing Then Return False
+        ' A new cost enters the cache under a temporary TRO_ID, which classTroskovi's callback replaces with the server's.
+        If isNovi Then red("TRO_ID") = NewInt()
         classTroskovi.Snimi(isNovi, red)
         dtUredi = Nothing
         GCUredi.DataSource = Nothing

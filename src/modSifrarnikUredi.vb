@@ -29,6 +29,7 @@ Friend Module modSifrarnikUredi
         For Each c As DataColumn In dt.Columns
             c.ReadOnly = False
             c.AutoIncrement = False
+            c.AllowDBNull = True
         Next
         Dim novi As DataRow = dt.NewRow
         If NulaUKljuc AndAlso dt.Columns.Count > 0 AndAlso {GetType(Integer), GetType(Long), GetType(Short)}.Contains(dt.Columns(0).DataType) Then novi(0) = 0

@@ -16,14 +16,16 @@ Public Class Store
 
     Private Shared ReadOnly Brisanja As String() = {"Obrisi", "Brisi", "Delete", "Remove", "Izbrisi"}
     Private Shared ReadOnly Snimanja As String() = {"Snimi", "Save", "Insert", "Update", "Izmjeni", "Dodaj", "Add", "Set", "Upisi", "Kreiraj", "Create", "Spremi", "Razmjena"}
-    ' Families whose save and read operations name them differently (Snimi_VrstaNaloga, Refresh_VrsteNaloga).
-    Private Shared ReadOnly IstePorodice As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase) From {{"VrstaNaloga", "VrsteNaloga"}}
+    ' Families whose save and read operations name them differently (Snimi_VrstaNaloga, Refresh_VrsteNaloga; Snimi_Politike, DownloadPolitike).
+    Private Shared ReadOnly IstePorodice As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase) From {{"VrstaNaloga", "VrsteNaloga"}, {"Drzava", "Drzave"}, {"Kanton", "Kantoni"}, {"Grad", "Gradovi"}, {"NacinPlacanja", "NaciniPlacanja"}, {"Artikal", "Artikli"}, {"ArtikliGrupe", "GrupeArtikala"}, {"Politike", "DownloadPolitike"}}
     Private Shared ReadOnly Citanja As String() = {"Get", "Load", "Refresh", "Grid", "Lista", "Populate", "Popis", "Read", "Ucitaj", "Vrati", "Prikazi", "Show", "Daj", "Select"}
 
     ' company -> family -> kept data
     Private ReadOnly _podaci As New Dictionary(Of String, Dictionary(Of String, DataSet))(StringComparer.OrdinalIgnoreCase)
     Private ReadOnly _brojaci As New Dictionary(Of String, Integer)(StringComparer.OrdinalIgnoreCase)
     Private ReadOnly _lock As New Object()
+    ' The key of the first row a save received, as sent: the temporary id the caller's row carries (tmpID, OldId).
+    Private _poslaniKljuc As Object
     ' company|SubFolder/FileName -> the bytes of an uploaded document
     Private ReadOnly _dokumenti As New Dictionary(Of String, Byte())(StringComparer.OrdinalIgnoreCase)
 
@@ -122,7 +124,10 @@ Public Class Store
                     podaci.Add(red)
                 End If
             End If
+            _poslaniKljuc = Nothing
             If podaci.Count > 0 AndAlso vrsta <> VrstaOperacije.Brisanje Then
+                Dim prva = If(TypeOf podaci(0) Is DataSet, CType(podaci(0), DataSet).Tables.Cast(Of DataTable)().FirstOrDefault(), CType(podaci(0), DataTable))
+                If prva IsNot Nothing AndAlso prva.Columns.Count > 0 AndAlso prva.Rows.Count > 0 Then _poslaniKljuc = prva.Rows(0)(0)
                 Dim kljuc = firma & "|" & porodica
                 Dim ds = Kept(firma, porodica, True)
                 Dim brojac = Math.Max(If(_brojaci.ContainsKey(kljuc), _brojaci(kljuc), 0), NajveciId(ds))
@@ -229,13 +234,13 @@ Public Class Store
         Return prvi
     End Function
 
-    ''' <summary>The rows that the filters name: a filter matches the column of its name, or else an id (a name ending in ID) matches the key column (the first column of the family's first table), where given.</summary>
+    ''' <summary>The rows that the filters name: a filter matches the column of its name, or else an id (a name ending in ID, or the end of the key's name: BR for 04BR) matches the key column (the first column of the family's first table), where given.</summary>
     Private Shared Function Odabrani(t As DataTable, filteri As List(Of KeyValuePair(Of String, Object)), kljuc As String, svi As Boolean) As List(Of DataRow)
         Dim vazeci As New List(Of KeyValuePair(Of String, Object))
         For Each f In filteri
             If t.Columns.Contains(f.Key) Then
                 vazeci.Add(f)
-            ElseIf kljuc IsNot Nothing AndAlso f.Key.EndsWith("ID", StringComparison.OrdinalIgnoreCase) AndAlso t.Columns.Contains(kljuc) Then
+            ElseIf kljuc IsNot Nothing AndAlso (f.Key.EndsWith("ID", StringComparison.OrdinalIgnoreCase) OrElse kljuc.EndsWith(f.Key, StringComparison.OrdinalIgnoreCase)) AndAlso t.Columns.Contains(kljuc) Then
                 vazeci.Add(New KeyValuePair(Of String, Object)(kljuc, f.Value))
             End If
         Next
@@ -281,7 +286,12 @@ Public Class Store
         ' The status of an exchange (RazmjenaRM's iRazmjenjeno) is 1: exchanged.
         If ime = "iRazmjenjeno" Then Return 1
         If {GetType(Integer), GetType(Long), GetType(Short), GetType(Decimal), GetType(Double), GetType(Single), GetType(Byte)}.Contains(t) Then
-            ' A save gives the id of the row it kept, a read or a delete the number of rows that it names.
+            ' A save gives back the temporary id it was sent under its own name, and the id of the row it kept;
+            ' a read or a delete the number of rows that it names.
+            If vrsta = VrstaOperacije.Snimanje AndAlso _poslaniKljuc IsNot Nothing AndAlso Not IsDBNull(_poslaniKljuc) AndAlso {"tmp", "temp", "old"}.Any(Function(x) ime.IndexOf(x, StringComparison.OrdinalIgnoreCase) >= 0) Then
+                Dim poslani As Long
+                If Long.TryParse(Convert.ToString(_poslaniKljuc), poslani) Then Return Convert.ChangeType(poslani, t)
+            End If
             Dim broj As Object = If(vrsta = VrstaOperacije.Snimanje AndAlso id IsNot Nothing AndAlso IsNumeric(id.GetType()), id, pogled.Tables(0).Rows.Count)
             Return Convert.ChangeType(broj, t)
         End If

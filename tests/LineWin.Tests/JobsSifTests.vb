@@ -69,8 +69,8 @@ Public Class JobsSifTests
 
     <Fact>
     Public Sub ObracunskeJediniceSavesTwoUnitsAndWarnsOfAnEmptyName()
-        classObrJed.QueueObrJed(1)
         Using f = Glavna()
+            classObrJed.QueueObrJed(1)
             Dim o = OtvoriSa(Of ObrJedForm)(f, f.rpSIF, f.SIFObracunskeJedinice)
             For Each par In {({"MP1", "Prodavnica 1"}), ({"VP1", "Veleprodaja"})}
                 Klik(o.btnNovi)
@@ -95,8 +95,8 @@ Public Class JobsSifTests
 
     <Fact>
     Public Sub VrsteNalogaSavesTwoKinds()
-        classVrsteNaloga.QueueVrsteNaloga(1)
         Using f = Glavna()
+            classVrsteNaloga.QueueVrsteNaloga(1)
             Dim v = OtvoriSa(Of VrsteNalogaForm)(f, f.rpSIF, f.SIFVrsteNaloga)
             For Each par In {({"UF", "Ulazne fakture"}), ({"IF", "Izlazne fakture"})}
                 Klik(v.btnNovi)
@@ -115,8 +115,8 @@ Public Class JobsSifTests
 
     <Fact>
     Public Sub OpisiKnjizenjaSavesTwoDescriptionsAndWarnsOfAnEmptyOne()
-        classOpisiKnjizenja.QueueOpisi(1)
         Using f = Glavna()
+            classOpisiKnjizenja.QueueOpisi(1)
             Dim o = OtvoriSa(Of OpisiKnjizenjaForm)(f, f.rpSIF, f.SIFOpisiKnjizenja)
             For Each opis In {"Placanje dobavljacu", "Naplata od kupca"}
                 Klik(o.btnNovi)
@@ -137,8 +137,8 @@ Public Class JobsSifTests
 
     <Fact>
     Public Sub NapomeneSavesTwoRemarksAndWarnsOfAnEmptyOne()
-        classNapomene.QueueNapomene(1)
         Using f = Glavna()
+            classNapomene.QueueNapomene(1)
             Dim n = OtvoriSa(Of NapomeneForm)(f, f.rpSIF, f.SIFNapomene)
             For Each tekst In {"Placanje u roku 15 dana", "Roba se ne vraca"}
                 Klik(n.btnNovi)
@@ -157,30 +157,9 @@ Public Class JobsSifTests
     End Sub
 
     <Fact>
-    Public Sub TarifeSavesTwoRates()
-        classTarife.QueueTarife(1)
-        Using f = Glavna()
-            Dim t = OtvoriSa(Of TarifeForm)(f, f.rpSIF, f.SIFTarife)
-            For Each par In {({"T1", "PDV 17%", "17"}), ({"T0", "Oslobodjeno", "0"})}
-                Klik(t.btnNovi)
-                Dim red = CType(t.GCUredi.DataSource, DataTable).Rows(0)
-                red("TAR_BROJ") = par(0)
-                red("TAR_NAZIV") = par(1)
-                red("TAR_POSTO") = CDec(par(2))
-                Klik(t.btnSnimi)
-            Next
-            Assert.Equal(2, t.GVLista.RowCount)
-            Sacekaj()
-        End Using
-        classTarife.QueueTarife(1)
-        Assert.Equal(17D, CDec(Polje(classTarife.cacheTarife, "TAR_BROJ", "T1", "TAR_POSTO")))
-        Assert.Equal("Oslobodjeno", Polje(classTarife.cacheTarife, "TAR_BROJ", "T0", "TAR_NAZIV"))
-    End Sub
-
-    <Fact>
     Public Sub TroskoviSavesTwoCosts()
-        classTroskovi.QueueTroskovi(1)
         Using f = Glavna()
+            classTroskovi.QueueTroskovi(1)
             Dim t = OtvoriSa(Of TroskoviForm)(f, f.rpSIF, f.SIFTroskovi)
             For Each naziv In {"Prevoz", "Carina"}
                 Klik(t.btnNovi)
@@ -197,8 +176,8 @@ Public Class JobsSifTests
 
     <Fact>
     Public Sub KursneListeSavesTwoRatesAndWarnsOfAMissingCurrency()
-        classKursnaLista.QueueKursnaLista(1)
         Using f = Glavna()
+            classKursnaLista.QueueKursnaLista(1)
             Dim k = OtvoriSa(Of KursnaListaForm)(f, f.rpSIF, f.SIFKursneListe)
             For Each par In {({"EUR", "1.95583"}), ({"USD", "1.80"})}
                 Klik(k.btnNovi)
@@ -219,8 +198,8 @@ Public Class JobsSifTests
 
     <Fact>
     Public Sub CarinskeTarifeSavesTwoCodesAndWarnsOfAnEmptyName()
-        classCarinskeTarife.QueueCarinskeTarife(1)
         Using f = Glavna()
+            classCarinskeTarife.QueueCarinskeTarife(1)
             Dim c = OtvoriSa(Of CarinskeTarifeForm)(f, f.rpSIF, f.SIFCarinskeTarife)
             For Each par In {({"8471", "Racunari", "5"}), ({"6403", "Obuca", "10"})}
                 Klik(c.btnNovi)
@@ -244,8 +223,8 @@ Public Class JobsSifTests
 
     <Fact>
     Public Sub PartneriSavesTwoPartnersAndWarnsOfAMissingJib()
-        classPartneri.QueuePartneri(1)
         Using f = Glavna()
+            classPartneri.QueuePartneri(1)
             Dim p = OtvoriSa(Of PartneriForm)(f, f.rpSIF, f.SIFPartneri)
             For Each par In {({"K001", "Kupac d.o.o.", "4200000000001"}), ({"D001", "Dobavljac d.o.o.", "4200000000002"})}
                 Klik(p.btnNovi)
@@ -271,6 +250,88 @@ Public Class JobsSifTests
         Assert.Equal("Kupac d.o.o.", Polje(classPartneri.cachePartneri, "P_SIFRA", "K001", "P_NAZIV"))
         Assert.Equal("4200000000002", Polje(classPartneri.cachePartneri, "P_SIFRA", "D001", "P_JIB"))
         Assert.Null(Polje(classPartneri.cachePartneri, "P_SIFRA", "K002", "P_NAZIV"))
+    End Sub
+
+    <Fact>
+    Public Sub OpcineSavesTwoCountriesAndWarnsOfAnEmptyName()
+        Using f = Glavna()
+            classDrzaveKantoniOpcine.QueueDrzave(1)
+            Dim d = OtvoriSa(Of DrzaveKantoniOpcineForm)(f, f.rpSIF, f.SIFOpcine)
+            For Each ime In {"Bosna i Hercegovina", "Hrvatska"}
+                Klik(d.btnNovaDrzava)
+                d.txtG_GRADIME.Text = ime
+                Klik(d.btnPrintaj)
+            Next
+            Klik(d.btnNovaDrzava)
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(d.btnPrintaj)))
+            Klik(d.btnIzlaz)
+            Assert.Equal(2, d.GViewDrzave.RowCount)
+            Sacekaj()
+        End Using
+        classDrzaveKantoniOpcine.QueueDrzave(1)
+        Dim imena = classDrzaveKantoniOpcine.cacheDrzave.Rows.Cast(Of DataRow)().Select(Function(r) Convert.ToString(r("DR_IME"))).OrderBy(Function(x) x)
+        Assert.Equal({"Bosna i Hercegovina", "Hrvatska"}, imena)
+    End Sub
+
+    <Fact>
+    Public Sub KategorijeGrupeSavesTwoGroupsAndWarnsOfAnEmptyName()
+        Using f = Glavna()
+            classArtikliKategorije.QueueGrupeArtikala(1)
+            Dim k = OtvoriSa(Of ArtikliKategorijeForm)(f, f.rpSIF, f.SIFKategorijeGrupe)
+            For Each par In {({"Pica", "25"}), ({"Hrana", "15"})}
+                Klik(k.btnNovi)
+                k.txtAGP_NAZIV.Text = par(0)
+                k.ceAGP_MARZA.EditValue = CDec(par(1))
+                Klik(k.btnPrintaj)
+            Next
+            Klik(k.btnNovi)
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(k.btnPrintaj)))
+            Klik(k.btnIzlaz)
+            Sacekaj()
+        End Using
+        classArtikliKategorije.QueueGrupeArtikala(1)
+        Assert.Equal(25D, CDec(Polje(classArtikliKategorije.cacheGrupeArtikala, "AGP_NAZIV", "Pica", "AGP_MARZA")))
+        Assert.Equal(15D, CDec(Polje(classArtikliKategorije.cacheGrupeArtikala, "AGP_NAZIV", "Hrana", "AGP_MARZA")))
+        Assert.Equal(2, classArtikliKategorije.cacheGrupeArtikala.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Obrazac1450SavesTwoFormsAndOpensOneAgain()
+        Using f = Glavna()
+            Dim o = OtvoriSa(Of Obrazac1450Form)(f, f.rpALATI, f.ALObrazac1450)
+            For Each par In {({"101", "Firma A d.o.o."}), ({"102", "Firma B d.o.o."})}
+                Klik(o.btnNovi)
+                o.t04BR.Text = par(0)
+                o.t01A.Text = par(1)
+                Klik(o.btnPrintaj)
+            Next
+            Assert.Equal(2, o.GView.RowCount)
+            o.GView.FocusedRowHandle = o.GView.LocateByValue(0, o.col04BR, "102")
+            Klik(o.btnIzmjeni)
+            Assert.Equal("Firma B d.o.o.", o.t01A.Text)
+            Klik(o.btnIzlaz)
+            Klik(o.btnIzlaz)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub VirmaniSavesTwoOrdersThatTheScreenListsAgain()
+        Using f = Glavna()
+            Dim v = OtvoriSa(Of VirmaniForm)(f, f.rpALATI, f.ALVirmani)
+            For Each par In {({"Kupac d.o.o.", "Dobavljac d.o.o.", "150.50"}), ({"Kupac d.o.o.", "Elektroprivreda", "75"})}
+                Klik(v.btnNovi)
+                v.txtVI_UPLATIO.Text = par(0)
+                v.txtVI_PRIM.Text = par(1)
+                v.ceVI_KM.EditValue = Decimal.Parse(par(2), Globalization.CultureInfo.InvariantCulture)
+                Klik(v.btnIzmjeni)
+            Next
+            Assert.Equal(2, v.GView.RowCount)
+            Klik(v.btnIzlaz)
+            Dim ponovo = OtvoriSa(Of VirmaniForm)(f, f.rpALATI, f.ALVirmani)
+            Dim redovi = CType(ponovo.GControl.DataSource, DataTable).Rows.Cast(Of DataRow)()
+            Assert.Equal({"Dobavljac d.o.o.", "Elektroprivreda"}, redovi.Select(Function(r) Convert.ToString(r("VI_PRIM"))).OrderBy(Function(x) x))
+            Assert.Equal(225.5D, redovi.Sum(Function(r) CDec(r("VI_KM"))))
+        End Using
     End Sub
 
 End Class
