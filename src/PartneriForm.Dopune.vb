@@ -152,6 +152,9 @@ Partial Public Class PartneriForm
         ClearFields(pnl)
         ceAktivno.Checked = True
         cePravno.Checked = True
+        ' Snimi stores these two as they are: no debt limit kind (0, as MaxDugTip reads an empty one) and no web partner.
+        cboVrstaMaxDuga.EditValue = 0S
+        LookUpWebPartner.EditValue = String.Empty
         txtSifra.Enabled = True
         isNew = True
         txtSifra.Focus()

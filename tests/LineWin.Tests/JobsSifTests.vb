@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports System.Windows.Forms
 Imports LineWin
 
@@ -332,6 +333,185 @@ Public Class JobsSifTests
             Assert.Equal({"Dobavljac d.o.o.", "Elektroprivreda"}, redovi.Select(Function(r) Convert.ToString(r("VI_PRIM"))).OrderBy(Function(x) x))
             Assert.Equal(225.5D, redovi.Sum(Function(r) CDec(r("VI_KM"))))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub PutniNaloziSavesTwoOrdersAndWarnsOfAMissingDriver()
+        Using f = Glavna()
+            Dim p = OtvoriSa(Of PutniNaloziForm)(f, f.rpALATI, f.ALPutniNalozi)
+            For Each par In {({"0001/2026", "Marko Markovic", "Sarajevo"}), ({"0002/2026", "Ana Anic", "Mostar"})}
+                Klik(p.btnNovi)
+                p.txtPN_BROJ.Text = par(0)
+                p.txtPN_VOZAC.Text = par(1)
+                p.txtPN_UMJESTO.Text = par(2)
+                Assert.True(p.Snimi())
+            Next
+            Klik(p.btnNovi)
+            p.txtPN_BROJ.Text = "0003/2026"
+            Dim ok As Boolean = True
+            Assert.Equal(1, ZatvoriPoruke(Sub() ok = p.Snimi()))
+            Assert.False(ok)
+            Klik(p.btnIzlaz)
+            Dim ponovo = OtvoriSa(Of PutniNaloziForm)(f, f.rpALATI, f.ALPutniNalozi)
+            Assert.Equal(2, ponovo.GView.RowCount)
+            Assert.Equal("Mostar", Polje(CType(ponovo.GControl.DataSource, DataTable), "PN_BROJ", "0002/2026", "PN_UMJESTO"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PutniVozilaSavesTwoOrdersAndWarnsOfAMissingDriver()
+        Using f = Glavna()
+            Dim p = OtvoriSa(Of PutniVozilaForm)(f, f.rpALATI, f.ALPutniVozila)
+            For Each par In {({"0001/2026", "Marko Markovic", "Sarajevo - Zenica"}), ({"0002/2026", "Ana Anic", "Mostar - Split"})}
+                Klik(p.btnNovi)
+                p.txtPV_BROJ.Text = par(0)
+                p.txtPV_VOZAC.Text = par(1)
+                p.txtPV_RELACIJA.Text = par(2)
+                Assert.True(p.Snimi())
+            Next
+            Klik(p.btnNovi)
+            p.txtPV_BROJ.Text = "0003/2026"
+            Dim ok As Boolean = True
+            Assert.Equal(1, ZatvoriPoruke(Sub() ok = p.Snimi()))
+            Assert.False(ok)
+            Klik(p.btnIzlaz)
+            Dim ponovo = OtvoriSa(Of PutniVozilaForm)(f, f.rpALATI, f.ALPutniVozila)
+            Assert.Equal(2, ponovo.GView.RowCount)
+            Assert.Equal("Mostar - Split", Polje(CType(ponovo.GControl.DataSource, DataTable), "PV_BROJ", "0002/2026", "PV_RELACIJA"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CirkularnaPismaSavesTwoLettersAndWarnsOfAMissingSubject()
+        Using f = Glavna()
+            Dim c = OtvoriSa(Of CirkularnaPismaForm)(f, f.rpALATI, f.ALCirkularnaPisma)
+            Dim idovi As New List(Of Integer)
+            For Each par In {({"1/2026", "Nove cijene", "Od 1.2. vrijede nove cijene."}), ({"2/2026", "Radno vrijeme", "Za praznike ne radimo."})}
+                Klik(c.btnNovi)
+                c.txtBROJ.Text = par(0)
+                c.txtPREDMET.Text = par(1)
+                c.meTEKST.Text = par(2)
+                idovi.Add(c.Snimi())
+            Next
+            Assert.DoesNotContain(0, idovi)
+            Klik(c.btnNovi)
+            c.txtBROJ.Text = "3/2026"
+            Dim id As Integer = -1
+            Assert.Equal(1, ZatvoriPoruke(Sub() id = c.Snimi()))
+            Assert.Equal(0, id)
+            Klik(c.btnIzlaz)
+            Dim ponovo = OtvoriSa(Of CirkularnaPismaForm)(f, f.rpALATI, f.ALCirkularnaPisma)
+            Assert.Equal(2, ponovo.GView.RowCount)
+            ponovo.UcitajPismo(idovi(1))
+            Assert.Equal("Radno vrijeme", ponovo.txtPREDMET.Text)
+            Assert.Equal("Za praznike ne radimo.", ponovo.meTEKST.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PutniTeretniSavesTwoOrdersAndWarnsOfAMissingDriver()
+        Using f = Glavna()
+            Dim p = OtvoriSa(Of PutniVozilaTeretniForm)(f, f.rpALATI, f.ALPutniTeretni)
+            Klik(p.btnNovi)
+            Assert.True(p.btnNovi.Enabled, "novi")
+            Assert.True(p.xTC.Visible, "xtc")
+            For Each par In {({"0001/2026", "Marko Markovic", "Sarajevo - Ploce"}), ({"0002/2026", "Ana Anic", "Tuzla - Beograd"})}
+                p.txtPV_BROJ.Text = par(0)
+                p.txtPV_VOZAC.Text = par(1)
+                p.txtPV_RELACIJA.Text = par(2)
+                Klik(p.btnIzmjeni)
+                Assert.True(p.xTC.Visible, "xtc " & par(0) & " " & p.GView.RowCount)
+            Next
+            p.txtPV_BROJ.Text = "0003/2026"
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(p.btnIzmjeni)))
+            Klik(p.btnIzlaz)
+            Klik(p.btnIzlaz)
+            Dim ponovo = OtvoriSa(Of PutniVozilaTeretniForm)(f, f.rpALATI, f.ALPutniTeretni)
+            Assert.Equal(2, ponovo.GView.RowCount)
+            Assert.Equal("Tuzla - Beograd", Polje(CType(ponovo.GControl.DataSource, DataTable), "PV_BROJ", "0002/2026", "PV_RELACIJA"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PutniInoSavesTwoOrdersAndWarnsOfAMissingTraveller()
+        Using f = Glavna()
+            Dim p = OtvoriSa(Of PutniInoForm)(f, f.rpALATI, f.ALPutniIno)
+            For Each par In {({"0001/2026", "Marko Markovic", "Bec"}), ({"0002/2026", "Ana Anic", "Minhen"})}
+                Klik(p.btnNovi)
+                p.txtPI_BROJ.Text = par(0)
+                p.txtPI_GOSP.Text = par(1)
+                p.txtPI_PRAVAC.Text = par(2)
+                Klik(p.btnPrintaj)
+            Next
+            Klik(p.btnNovi)
+            p.txtPI_BROJ.Text = "0003/2026"
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(p.btnPrintaj)))
+            Klik(p.btnIzlaz)
+            Klik(p.btnIzlaz)
+            Dim ponovo = OtvoriSa(Of PutniInoForm)(f, f.rpALATI, f.ALPutniIno)
+            Assert.Equal(2, ponovo.GView.RowCount)
+            Assert.Equal("Minhen", Polje(CType(ponovo.GControl.DataSource, DataTable), "PI_BROJ", "0002/2026", "PI_PRAVAC"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BudzetSavesTwoAccountsAndWarnsOfAMissingAccount()
+        Using f = Glavna()
+            Dim b = OtvoriSa(Of KontaBudzetForm)(f, f.rpSIF, f.SIFBudzet)
+            For Each par In {({"6100", "1200"}), ({"6200", "600"})}
+                Klik(b.btnNovi)
+                b.txtKonto.Text = par(0)
+                b.ceB01.EditValue = CDec(par(1))
+                b.ceB02.EditValue = CDec(par(1))
+                Klik(b.btnPrintaj)
+            Next
+            Klik(b.btnNovi)
+            b.ceB01.EditValue = 100D
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(b.btnPrintaj)))
+            Klik(b.btnIzlaz)
+            Assert.Equal(2, b.GView.RowCount)
+            Dim redovi = CType(b.GControl.DataSource, DataTable)
+            Assert.Equal(1200D, CDec(Polje(redovi, "KONTO", "6100", "B02")))
+            Assert.Equal(600D, CDec(Polje(redovi, "KONTO", "6200", "B01")))
+        End Using
+    End Sub
+
+    Private Shared Sub NapustiPolje(ByVal c As Control)
+        GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub NaciniPlacanjaSavesTwoWaysAndWarnsOfAnEmptyName()
+        Using f = Glavna()
+            classKonta.QueueKonta(1)
+            classNaciniPlacanja.QueueNaciniPlacanja(1)
+            Dim konto = classKonta.cacheKonta.NewRow
+            konto("K_KONTO") = "2040"
+            konto("K_OPISKONTA") = "Potrazivanja po karticama"
+            konto("K_TIPKONTA") = 0S
+            konto("K_Aktivno") = True
+            Assert.True(classKonta.Snimi(True, konto))
+            Dim n = OtvoriSa(Of NaciniPlacanjaForm)(f, f.rpSIF, f.SIFNaciniPlacanja)
+            For Each par In {({"Gotovina", "0"}), ({"Visa", "1"})}
+                Klik(n.btnNovi)
+                n.txtNP_NAZIV.Text = par(0)
+                n.txtNP_KONTO.Text = "2040"
+                NapustiPolje(n.txtNP_KONTO)
+                n.cboNP_TIP.EditValue = CShort(par(1))
+                Klik(n.btnPrintaj)
+            Next
+            Klik(n.btnNovi)
+            n.txtNP_KONTO.Text = "2040"
+            NapustiPolje(n.txtNP_KONTO)
+            n.cboNP_TIP.EditValue = 0S
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(n.btnPrintaj)))
+            Klik(n.btnIzlaz)
+            Sacekaj()
+        End Using
+        classNaciniPlacanja.QueueNaciniPlacanja(1)
+        Assert.Equal("2040", Polje(classNaciniPlacanja.cacheNaciniPlacanja, "NP_NAZIV", "Visa", "NP_KONTO"))
+        Assert.Equal(1, CInt(Polje(classNaciniPlacanja.cacheNaciniPlacanja, "NP_NAZIV", "Visa", "NP_TIP")))
+        Assert.Equal(2, classNaciniPlacanja.cacheNaciniPlacanja.Rows.Count)
     End Sub
 
 End Class
