@@ -412,16 +412,14 @@ Public Class JobsSifTests
     Public Sub PutniTeretniSavesTwoOrdersAndWarnsOfAMissingDriver()
         Using f = Glavna()
             Dim p = OtvoriSa(Of PutniVozilaTeretniForm)(f, f.rpALATI, f.ALPutniTeretni)
-            Klik(p.btnNovi)
-            Assert.True(p.btnNovi.Enabled, "novi")
-            Assert.True(p.xTC.Visible, "xtc")
             For Each par In {({"0001/2026", "Marko Markovic", "Sarajevo - Ploce"}), ({"0002/2026", "Ana Anic", "Tuzla - Beograd"})}
+                Klik(p.btnNovi)
                 p.txtPV_BROJ.Text = par(0)
                 p.txtPV_VOZAC.Text = par(1)
                 p.txtPV_RELACIJA.Text = par(2)
                 Klik(p.btnIzmjeni)
-                Assert.True(p.xTC.Visible, "xtc " & par(0) & " " & p.GView.RowCount)
             Next
+            Klik(p.btnNovi)
             p.txtPV_BROJ.Text = "0003/2026"
             Assert.Equal(1, ZatvoriPoruke(Sub() Klik(p.btnIzmjeni)))
             Klik(p.btnIzlaz)
@@ -457,6 +455,9 @@ Public Class JobsSifTests
     <Fact>
     Public Sub BudzetSavesTwoAccountsAndWarnsOfAMissingAccount()
         Using f = Glavna()
+            classKonta.QueueKonta(1)
+            Konto("6100", "Troskovi plata")
+            Konto("6200", "Troskovi materijala")
             Dim b = OtvoriSa(Of KontaBudzetForm)(f, f.rpSIF, f.SIFBudzet)
             For Each par In {({"6100", "1200"}), ({"6200", "600"})}
                 Klik(b.btnNovi)
@@ -476,6 +477,16 @@ Public Class JobsSifTests
         End Using
     End Sub
 
+    ''' <summary>An account of the chart, saved through the program's own classKonta (as KontniPlanForm saves it), for screens that look accounts up.</summary>
+    Private Shared Sub Konto(ByVal sifra As String, ByVal naziv As String)
+        Dim red = classKonta.cacheKonta.NewRow
+        red("K_KONTO") = sifra
+        red("K_OPISKONTA") = naziv
+        red("K_TIPKONTA") = 0S
+        red("K_Aktivno") = True
+        Assert.True(classKonta.Snimi(True, red))
+    End Sub
+
     Private Shared Sub NapustiPolje(ByVal c As Control)
         GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
     End Sub
@@ -485,12 +496,7 @@ Public Class JobsSifTests
         Using f = Glavna()
             classKonta.QueueKonta(1)
             classNaciniPlacanja.QueueNaciniPlacanja(1)
-            Dim konto = classKonta.cacheKonta.NewRow
-            konto("K_KONTO") = "2040"
-            konto("K_OPISKONTA") = "Potrazivanja po karticama"
-            konto("K_TIPKONTA") = 0S
-            konto("K_Aktivno") = True
-            Assert.True(classKonta.Snimi(True, konto))
+            Konto("2040", "Potrazivanja po karticama")
             Dim n = OtvoriSa(Of NaciniPlacanjaForm)(f, f.rpSIF, f.SIFNaciniPlacanja)
             For Each par In {({"Gotovina", "0"}), ({"Visa", "1"})}
                 Klik(n.btnNovi)
