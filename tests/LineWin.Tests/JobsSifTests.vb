@@ -520,4 +520,30 @@ Public Class JobsSifTests
         Assert.Equal(2, classNaciniPlacanja.cacheNaciniPlacanja.Rows.Count)
     End Sub
 
+    <Fact>
+    Public Sub PoslovnePolitikeListEachTheirKindOfPolicies()
+        Using f = Glavna()
+            classPolitike.QueuePolitike_Stream(1)
+            Dim nove = classPolitike.cachePolitike.Clone()
+            nove.PrimaryKey = Nothing
+            For Each par In {({"0", "Kupci 5%"}), ({"1", "Dobavljaci 3%"}), ({"2", "Interne 1%"})}
+                Dim red = nove.NewRow
+                red("POL_ID") = 0
+                red("POL_NAZIV") = par(1)
+                red("POL_KUPACDOBAVLJAC") = CInt(par(0))
+                red("POL_AKTIVNO") = 1
+                nove.Rows.Add(red)
+            Next
+            Dim wizard As New classPolitike
+            wizard.Snimi(nove)
+            Assert.Equal(3, classPolitike.cachePolitike.Rows.Count)
+            For Each par In {Tuple.Create(CObj(f.SIFPoslovnePolitike), "Kupci 5%"), Tuple.Create(CObj(f.SIFPoslovnePolitikeDOB), "Dobavljaci 3%"), Tuple.Create(CObj(f.SIFPoslovnePolitikeInterne), "Interne 1%")}
+                Dim p = OtvoriSa(Of PolitikeForm)(f, f.rpSIF, par.Item1)
+                Assert.Equal(1, p.GView.RowCount)
+                Assert.Equal(par.Item2, p.GView.GetRowCellValue(0, "POL_NAZIV"))
+                Klik(p.btnIzlaz)
+            Next
+        End Using
+    End Sub
+
 End Class
