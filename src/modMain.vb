@@ -141,11 +141,11 @@ Partial Module modMain
 #Region " Pomoc "
 
     ''' <summary>
-    ''' Otvara stranicu dokumentacije za poglavlje (PoglavljeHelpa).
+    ''' Otvara stranicu dokumentacije za poglavlje (PoglavljeHelpa ili njegov broj kao tekst; prazan tekst: pocetna stranica).
     ''' </summary>
     Friend Sub HelpPoziv(ByVal Poglavlje As Object)
         Try
-            Process.Start(gDokumentacijaURI & NullToPrazno(CInt(Poglavlje)))
+            Process.Start(gDokumentacijaURI & If(TypeOf Poglavlje Is String, CStr(Poglavlje), NullToPrazno(CInt(Poglavlje))))
         Catch ex As Exception
             WarningMessage(ex.Message)
         End Try

@@ -42,11 +42,15 @@ Public Class JobsSifTests
         Assert.Equal("Dobavljaci u zemlji", classKonta.cacheKonta.Rows.Find("4320")("K_OPISKONTA"))
     End Sub
 
-    Private Shared Function OtvoriSa(Of T As Form)(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As T
+    Private Shared Sub Klikni(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object)
         ' The page is a top menu; after the language items its caption may also name a group of another page.
         Dim stranica = CType(f.RibonAplikacije, MenuStrip).Items.OfType(Of ToolStripMenuItem)().First(Function(m) m.Text = strana.Text)
         Dim stavka = stranica.DropDownItems.OfType(Of ToolStripMenuItem)().SelectMany(Function(g) g.DropDownItems.OfType(Of ToolStripItem)().Concat(g.DropDownItems.OfType(Of ToolStripMenuItem)().SelectMany(Function(m) m.DropDownItems.OfType(Of ToolStripItem)()))).First(Function(i) i.Text = komanda.Caption)
         stavka.PerformClick()
+    End Sub
+
+    Private Shared Function OtvoriSa(Of T As Form)(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As T
+        Klikni(f, strana, komanda)
         Return f.MdiChildren.OfType(Of T)().Single()
     End Function
 
@@ -543,6 +547,49 @@ Public Class JobsSifTests
                 Assert.Equal(par.Item2, p.GView.GetRowCellValue(0, "POL_NAZIV"))
                 Klik(p.btnIzlaz)
             Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GrupeKarticaSavesTwoGroupsAndWarnsOfAnEmptyName()
+        Using f = Glavna()
+            Dim g = OtvoriSa(Of MALGrupeKartica)(f, f.rpALATI, f.ALMalCardGrupe)
+            For Each naziv In {"Zlatna kartica", "Srebrna kartica"}
+                Klik(g.btnNovi)
+                g.txtNaziv.Text = naziv
+                Assert.True(g.Snimi() > 0)
+            Next
+            Klik(g.btnNovi)
+            Dim rez As Integer = 0
+            Assert.Equal(1, ZatvoriPoruke(Sub() rez = g.Snimi()))
+            Assert.Equal(-1, rez)
+            Assert.Equal(2, g.GVGrupe.RowCount)
+            Dim druga = CType(g.GCGrupe.DataSource, DataTable).Rows.Cast(Of DataRow)().First(Function(r) CStr(r("MKG_NAZIV")) = "Srebrna kartica")
+            g.LoadGrupa(CShort(druga("MKG_ID")))
+            Assert.Equal("Srebrna kartica", g.txtNaziv.Text)
+            Klik(g.btnIzlaz)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OProgramuShowsTheProgramAndTheSignedInCompany()
+        Using f = Glavna()
+            Dim firma As String = Nothing
+            Dim verzija As String = Nothing
+            Using t As New Timer With {.Interval = 100}
+                AddHandler t.Tick, Sub()
+                                       Dim o = Application.OpenForms.OfType(Of AboutForm)().FirstOrDefault()
+                                       If o Is Nothing OrElse Not o.Visible Then Exit Sub
+                                       firma = o.lblFirma.Text
+                                       verzija = o.lblVerzija.Text
+                                       Klik(o.btnOK)
+                                   End Sub
+                t.Start()
+                Klikni(f, f.rpALATI, f.btnPOMOProgramu)
+                t.Stop()
+            End Using
+            Assert.Equal(gNaslovMainForme, firma)
+            Assert.Equal(GetType(MainForm).Assembly.GetName().Version.ToString(), verzija)
         End Using
     End Sub
 
