@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports System.Windows.Forms
 Imports LineWin
 
-' The jobs of the SIF page's first group (rpgSIF) as the program runs them: the ribbon click of MainForm opens
+' The jobs of the SIF page (code lists) and the AL page (tools) as the program runs them: the ribbon click of MainForm opens
 ' the screen, the screen takes two new items and once a mistake its code checks, and the stand-in cloud server
 ' (stubs/CloudServer, in-process on 127.0.0.1) keeps what was saved; the program's own reload reads it back.
 Public Class JobsSifTests
@@ -588,8 +588,20 @@ Public Class JobsSifTests
                 Klikni(f, f.rpALATI, f.btnPOMOProgramu)
                 t.Stop()
             End Using
-            Assert.Equal(gNaslovMainForme, firma)
+            Assert.Equal(NullToPrazno(gNaslovMainForme), firma)
             Assert.Equal(GetType(MainForm).Assembly.GetName().Version.ToString(), verzija)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ZadrugeInAndOutNameTheirPartnerAsCustomerAndSupplier()
+        Using f = Glavna()
+            For Each par In {Tuple.Create(CObj(f.btnALUlazZadruge), 2137, 497), Tuple.Create(CObj(f.btnALIzlazZadruge), 2138, 495)}
+                Dim z = OtvoriSa(Of ZadrugeForm)(f, f.rpALATI, par.Item1)
+                Assert.Equal(LR(2835, -1) & " - " & LR(par.Item2, -1), z.Text)
+                Assert.Equal(LR(par.Item3, -1), z.lblKupac.Text)
+                Klik(z.btnIzlaz)
+            Next
         End Using
     End Sub
 
