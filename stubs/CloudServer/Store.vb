@@ -17,7 +17,7 @@ Public Class Store
     Private Shared ReadOnly Brisanja As String() = {"Obrisi", "Brisi", "Delete", "Remove", "Izbrisi"}
     Private Shared ReadOnly Snimanja As String() = {"Snimi", "Save", "Insert", "Update", "Izmjeni", "Dodaj", "Add", "Set", "Upisi", "Kreiraj", "Create", "Spremi", "Razmjena"}
     ' Families whose save and read operations name them differently (Snimi_VrstaNaloga, Refresh_VrsteNaloga; Snimi_Politike, DownloadPolitike).
-    Private Shared ReadOnly IstePorodice As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase) From {{"VrstaNaloga", "VrsteNaloga"}, {"Drzava", "Drzave"}, {"Kanton", "Kantoni"}, {"Grad", "Gradovi"}, {"NacinPlacanja", "NaciniPlacanja"}, {"Artikal", "Artikli"}, {"ArtikliGrupe", "GrupeArtikala"}, {"Politike", "DownloadPolitike"}, {"Politike_New_DT", "DownloadPolitike"}, {"GrupuKarticu", "GrupeKartica"}, {"GrupuKartica", "GrupeKartica"}}
+    Private Shared ReadOnly IstePorodice As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase) From {{"VrstaNaloga", "VrsteNaloga"}, {"Drzava", "Drzave"}, {"NacinPlacanja", "NaciniPlacanja"}, {"ArtikliGrupe", "GrupeArtikala"}, {"Politike", "DownloadPolitike"}, {"Politike_New_DT", "DownloadPolitike"}, {"GrupuKarticu", "GrupeKartica"}}
     Private Shared ReadOnly Citanja As String() = {"Get", "Load", "Refresh", "Grid", "Lista", "Populate", "Popis", "Read", "Ucitaj", "Vrati", "Prikazi", "Show", "Daj", "Select"}
 
     ' company -> family -> kept data

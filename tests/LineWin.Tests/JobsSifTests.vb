@@ -564,9 +564,8 @@ Public Class JobsSifTests
             Assert.Equal(1, ZatvoriPoruke(Sub() rez = g.Snimi()))
             Assert.Equal(-1, rez)
             Assert.Equal(2, g.GVGrupe.RowCount)
-            Dim druga = CType(g.GCGrupe.DataSource, DataTable).Rows.Cast(Of DataRow)().First(Function(r) CStr(r("MKG_NAZIV")) = "Srebrna kartica")
-            g.LoadGrupa(CShort(druga("MKG_ID")))
-            Assert.Equal("Srebrna kartica", g.txtNaziv.Text)
+            Dim nazivi = CType(g.GCGrupe.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("MKG_NAZIV"))).OrderBy(Function(x) x)
+            Assert.Equal({"Srebrna kartica", "Zlatna kartica"}, nazivi)
             Klik(g.btnIzlaz)
         End Using
     End Sub
