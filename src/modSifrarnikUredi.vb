@@ -30,6 +30,7 @@ Friend Module modSifrarnikUredi
             c.ReadOnly = False
             c.AllowDBNull = True
             c.AutoIncrement = False
+            c.AllowDBNull = True
         Next
         Dim novi As DataRow = dt.NewRow
         If NulaUKljuc AndAlso dt.Columns.Count > 0 AndAlso {GetType(Integer), GetType(Long), GetType(Short)}.Contains(dt.Columns(0).DataType) Then novi(0) = 0

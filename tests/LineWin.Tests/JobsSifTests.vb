@@ -1,6 +1,8 @@
+Imports System.Reflection
+Imports System.Windows.Forms
 Imports LineWin
 
-' The jobs of the SIF page's first group (rpgSIF) as the program runs them: the ribbon click of MainForm opens
+' The jobs of the SIF page (code lists) and the AL page (tools) as the program runs them: the ribbon click of MainForm opens
 ' the screen, the screen takes two new items and once a mistake its code checks, and the stand-in cloud server
 ' (stubs/CloudServer, in-process on 127.0.0.1) keeps what was saved; the program's own reload reads it back.
 Public Class JobsSifTests
@@ -21,7 +23,7 @@ Public Class JobsSifTests
     Public Sub KontniPlanSavesTwoAccountsAndWarnsOfAnEmptyCode()
         classKonta.QueueKonta(1)
         Using f As New MainForm
-            Dim k = Otvori(Of KontniPlanForm)(f, f.rpSIF, f.SIFKontniPlan)
+            Dim k = OtvoriSa(Of KontniPlanForm)(f, f.rpSIF, f.SIFKontniPlan)
             For Each par In {({"2020", "Kupci u zemlji"}), ({"4320", "Dobavljaci u zemlji"})}
                 Klik(k.btnNovi)
                 k.txtK_KONTO.Text = par(0)
@@ -38,6 +40,568 @@ Public Class JobsSifTests
         classKonta.QueueKonta(1)
         Assert.Equal("Kupci u zemlji", classKonta.cacheKonta.Rows.Find("2020")("K_OPISKONTA"))
         Assert.Equal("Dobavljaci u zemlji", classKonta.cacheKonta.Rows.Find("4320")("K_OPISKONTA"))
+    End Sub
+
+    Private Shared Sub Klikni(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object)
+        ' The page is a top menu; after the language items its caption may also name a group of another page.
+        Dim stranica = CType(f.RibonAplikacije, MenuStrip).Items.OfType(Of ToolStripMenuItem)().First(Function(m) m.Text = strana.Text)
+        Dim stavka = stranica.DropDownItems.OfType(Of ToolStripMenuItem)().SelectMany(Function(g) g.DropDownItems.OfType(Of ToolStripItem)().Concat(g.DropDownItems.OfType(Of ToolStripMenuItem)().SelectMany(Function(m) m.DropDownItems.OfType(Of ToolStripItem)()))).First(Function(i) i.Text = komanda.Caption)
+        stavka.PerformClick()
+    End Sub
+
+    Private Shared Function OtvoriSa(Of T As Form)(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As T
+        Klikni(f, strana, komanda)
+        Return f.MdiChildren.OfType(Of T)().Single()
+    End Function
+
+    ''' <summary>
+    ''' The main window as the program starts it for the signed-in user (the sign-in window keeps the company,
+    ''' the code lists load); a screen it opens loads only once it is shown.
+    ''' </summary>
+    Private Shared Function Glavna() As MainForm
+        gAutoLoginKorisnik = "admin"
+        gAutoLoginPassword = "admin123"
+        Dim f As New MainForm
+        ZatvoriPoruke(Sub() f.Show())
+        Return f
+    End Function
+
+    ''' <summary>The value of a column in the row of a code list whose column kljuc holds id, or Nothing.</summary>
+    Private Shared Function Polje(ByVal t As DataTable, ByVal kljuc As String, ByVal id As Object, ByVal kolona As String) As Object
+        Dim r = t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x(kljuc)) = Convert.ToString(id))
+        Return If(r Is Nothing, Nothing, r(kolona))
+    End Function
+
+    <Fact>
+    Public Sub ObracunskeJediniceSavesTwoUnitsAndWarnsOfAnEmptyName()
+        Using f = Glavna()
+            classObrJed.QueueObrJed(1)
+            Dim o = OtvoriSa(Of ObrJedForm)(f, f.rpSIF, f.SIFObracunskeJedinice)
+            For Each par In {({"MP1", "Prodavnica 1"}), ({"VP1", "Veleprodaja"})}
+                Klik(o.btnNovi)
+                o.txtOJ_ID.Text = par(0)
+                o.txtOJ_NAZIV.Text = par(1)
+                o.LookUpGrad.EditValue = 1
+                Klik(o.btnPrintaj)
+            Next
+            Klik(o.btnNovi)
+            o.txtOJ_ID.Text = "MP2"
+            o.LookUpGrad.EditValue = 1
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(o.btnPrintaj)))
+            Klik(o.btnIzlaz)
+            Assert.Equal(2, o.GView.RowCount)
+            Sacekaj()
+        End Using
+        classObrJed.QueueObrJed(1)
+        Assert.Equal("Prodavnica 1", Polje(classObrJed.cacheObrJed, "OJ_ID", "MP1", "OJ_NAZIV"))
+        Assert.Equal("Veleprodaja", Polje(classObrJed.cacheObrJed, "OJ_ID", "VP1", "OJ_NAZIV"))
+        Assert.Null(Polje(classObrJed.cacheObrJed, "OJ_ID", "MP2", "OJ_NAZIV"))
+    End Sub
+
+    <Fact>
+    Public Sub VrsteNalogaSavesTwoKinds()
+        Using f = Glavna()
+            classVrsteNaloga.QueueVrsteNaloga(1)
+            Dim v = OtvoriSa(Of VrsteNalogaForm)(f, f.rpSIF, f.SIFVrsteNaloga)
+            For Each par In {({"UF", "Ulazne fakture"}), ({"IF", "Izlazne fakture"})}
+                Klik(v.btnNovi)
+                Dim red = CType(v.GCUredi.DataSource, DataTable).Rows(0)
+                red("VN") = par(0)
+                red("VN_NAZIV") = par(1)
+                Klik(v.btnSnimi)
+            Next
+            Assert.Equal(2, v.GVLista.RowCount)
+            Sacekaj()
+        End Using
+        classVrsteNaloga.QueueVrsteNaloga(1)
+        Assert.Equal("Ulazne fakture", Polje(classVrsteNaloga.cacheVrsteNaloga, "VN", "UF", "VN_NAZIV"))
+        Assert.Equal("Izlazne fakture", Polje(classVrsteNaloga.cacheVrsteNaloga, "VN", "IF", "VN_NAZIV"))
+    End Sub
+
+    <Fact>
+    Public Sub OpisiKnjizenjaSavesTwoDescriptionsAndWarnsOfAnEmptyOne()
+        Using f = Glavna()
+            classOpisiKnjizenja.QueueOpisi(1)
+            Dim o = OtvoriSa(Of OpisiKnjizenjaForm)(f, f.rpSIF, f.SIFOpisiKnjizenja)
+            For Each opis In {"Placanje dobavljacu", "Naplata od kupca"}
+                Klik(o.btnNovi)
+                o.txtOpisKnjizenja.Text = opis
+                Klik(o.btnPrintaj)
+            Next
+            Klik(o.btnNovi)
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(o.btnPrintaj)))
+            Klik(o.btnIzlaz)
+            Sacekaj()
+        End Using
+        classOpisiKnjizenja.QueueOpisi(1)
+        Dim opisi = classOpisiKnjizenja.cacheOpisi.Rows.Cast(Of DataRow)().Select(Function(r) Convert.ToString(r("OP_OPIS"))).ToList()
+        Assert.Equal(2, opisi.Count)
+        Assert.Contains("Placanje dobavljacu", opisi)
+        Assert.Contains("Naplata od kupca", opisi)
+    End Sub
+
+    <Fact>
+    Public Sub NapomeneSavesTwoRemarksAndWarnsOfAnEmptyOne()
+        Using f = Glavna()
+            classNapomene.QueueNapomene(1)
+            Dim n = OtvoriSa(Of NapomeneForm)(f, f.rpSIF, f.SIFNapomene)
+            For Each tekst In {"Placanje u roku 15 dana", "Roba se ne vraca"}
+                Klik(n.btnNovi)
+                n.txtNAP_TEXT.Text = tekst
+                Klik(n.btnPrintaj)
+            Next
+            Klik(n.btnNovi)
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(n.btnPrintaj)))
+            Klik(n.btnIzlaz)
+            Sacekaj()
+        End Using
+        classNapomene.QueueNapomene(1)
+        Dim napomene = classNapomene.cacheNapomene.Rows.Cast(Of DataRow)().Select(Function(r) Convert.ToString(r("NAP_TEXT"))).ToList()
+        Assert.Equal(2, napomene.Count)
+        Assert.Contains("Roba se ne vraca", napomene)
+    End Sub
+
+    <Fact>
+    Public Sub TroskoviSavesTwoCosts()
+        Using f = Glavna()
+            classTroskovi.QueueTroskovi(1)
+            Dim t = OtvoriSa(Of TroskoviForm)(f, f.rpSIF, f.SIFTroskovi)
+            For Each naziv In {"Prevoz", "Carina"}
+                Klik(t.btnNovi)
+                CType(t.GCUredi.DataSource, DataTable).Rows(0)("TRO_NAZIV") = naziv
+                Klik(t.btnSnimi)
+            Next
+            Sacekaj()
+        End Using
+        classTroskovi.QueueTroskovi(1)
+        Dim nazivi = classTroskovi.cacheTroskovi.Rows.Cast(Of DataRow)().Select(Function(r) Convert.ToString(r("TRO_NAZIV"))).ToList()
+        Assert.Equal({"Carina", "Prevoz"}, nazivi.OrderBy(Function(x) x))
+        Assert.Equal(2, classTroskovi.cacheTroskovi.Rows.Cast(Of DataRow)().Select(Function(r) r("TRO_ID")).Distinct().Count())
+    End Sub
+
+    <Fact>
+    Public Sub KursneListeSavesTwoRatesAndWarnsOfAMissingCurrency()
+        Using f = Glavna()
+            classKursnaLista.QueueKursnaLista(1)
+            Dim k = OtvoriSa(Of KursnaListaForm)(f, f.rpSIF, f.SIFKursneListe)
+            For Each par In {({"EUR", "1.95583"}), ({"USD", "1.80"})}
+                Klik(k.btnNovi)
+                k.lueKL_VALUTA.EditValue = par(0)
+                k.seKL_KURS.EditValue = Decimal.Parse(par(1), Globalization.CultureInfo.InvariantCulture)
+                Assert.True(k.Snimi())
+            Next
+            Klik(k.btnNovi)
+            Dim ok As Boolean = True
+            Assert.Equal(1, ZatvoriPoruke(Sub() ok = k.Snimi()))
+            Assert.False(ok)
+            Sacekaj()
+        End Using
+        classKursnaLista.QueueKursnaLista(1)
+        Assert.Equal(1.95583D, CDec(Polje(classKursnaLista.cacheKursnaLista, "KL_VALUTA", "EUR", "KL_KURS")))
+        Assert.Equal(1.8D, CDec(Polje(classKursnaLista.cacheKursnaLista, "KL_VALUTA", "USD", "KL_KURS")))
+    End Sub
+
+    <Fact>
+    Public Sub CarinskeTarifeSavesTwoCodesAndWarnsOfAnEmptyName()
+        Using f = Glavna()
+            classCarinskeTarife.QueueCarinskeTarife(1)
+            Dim c = OtvoriSa(Of CarinskeTarifeForm)(f, f.rpSIF, f.SIFCarinskeTarife)
+            For Each par In {({"8471", "Racunari", "5"}), ({"6403", "Obuca", "10"})}
+                Klik(c.btnNovi)
+                c.txtCT_ID.Text = par(0)
+                c.txtCT_NAZIV.Text = par(1)
+                c.ceCT_STOPA.EditValue = CDec(par(2))
+                Klik(c.btnPrintaj)
+            Next
+            Klik(c.btnNovi)
+            c.txtCT_ID.Text = "9999"
+            c.ceCT_STOPA.EditValue = 1D
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(c.btnPrintaj)))
+            Klik(c.btnIzlaz)
+            Sacekaj()
+        End Using
+        classCarinskeTarife.QueueCarinskeTarife(1)
+        Assert.Equal("Racunari", Polje(classCarinskeTarife.cacheCarinskeTarife, "CT_ID", "8471", "CT_NAZIV"))
+        Assert.Equal(10D, CDec(Polje(classCarinskeTarife.cacheCarinskeTarife, "CT_ID", "6403", "CT_STOPA")))
+        Assert.Null(Polje(classCarinskeTarife.cacheCarinskeTarife, "CT_ID", "9999", "CT_NAZIV"))
+    End Sub
+
+    <Fact>
+    Public Sub PartneriSavesTwoPartnersAndWarnsOfAMissingJib()
+        Using f = Glavna()
+            classPartneri.QueuePartneri(1)
+            Dim p = OtvoriSa(Of PartneriForm)(f, f.rpSIF, f.SIFPartneri)
+            For Each par In {({"K001", "Kupac d.o.o.", "4200000000001"}), ({"D001", "Dobavljac d.o.o.", "4200000000002"})}
+                Klik(p.btnNovi)
+                p.txtSifra.Text = par(0)
+                p.txtNaziv.Text = par(1)
+                p.txtJIB.Text = par(2)
+                p.LookUpGrad.EditValue = 1
+                p.txtAdresa.Text = "Titova 1"
+                p.txtZIP.Text = "71000"
+                Klik(p.btnPrintaj)
+            Next
+            Klik(p.btnNovi)
+            p.txtSifra.Text = "K002"
+            p.txtNaziv.Text = "Bez JIB-a"
+            p.LookUpGrad.EditValue = 1
+            p.txtAdresa.Text = "Titova 2"
+            p.txtZIP.Text = "71000"
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(p.btnPrintaj)))
+            Klik(p.btnIzlaz)
+            Sacekaj()
+        End Using
+        classPartneri.QueuePartneri(1)
+        Assert.Equal("Kupac d.o.o.", Polje(classPartneri.cachePartneri, "P_SIFRA", "K001", "P_NAZIV"))
+        Assert.Equal("4200000000002", Polje(classPartneri.cachePartneri, "P_SIFRA", "D001", "P_JIB"))
+        Assert.Null(Polje(classPartneri.cachePartneri, "P_SIFRA", "K002", "P_NAZIV"))
+    End Sub
+
+    <Fact>
+    Public Sub OpcineSavesTwoCountriesAndWarnsOfAnEmptyName()
+        Using f = Glavna()
+            classDrzaveKantoniOpcine.QueueDrzave(1)
+            Dim d = OtvoriSa(Of DrzaveKantoniOpcineForm)(f, f.rpSIF, f.SIFOpcine)
+            For Each ime In {"Bosna i Hercegovina", "Hrvatska"}
+                Klik(d.btnNovaDrzava)
+                d.txtG_GRADIME.Text = ime
+                Klik(d.btnPrintaj)
+            Next
+            Klik(d.btnNovaDrzava)
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(d.btnPrintaj)))
+            Klik(d.btnIzlaz)
+            Assert.Equal(2, d.GViewDrzave.RowCount)
+            Sacekaj()
+        End Using
+        classDrzaveKantoniOpcine.QueueDrzave(1)
+        Dim imena = classDrzaveKantoniOpcine.cacheDrzave.Rows.Cast(Of DataRow)().Select(Function(r) Convert.ToString(r("DR_IME"))).OrderBy(Function(x) x)
+        Assert.Equal({"Bosna i Hercegovina", "Hrvatska"}, imena)
+    End Sub
+
+    <Fact>
+    Public Sub KategorijeGrupeSavesTwoGroupsAndWarnsOfAnEmptyName()
+        Using f = Glavna()
+            classArtikliKategorije.QueueGrupeArtikala(1)
+            Dim k = OtvoriSa(Of ArtikliKategorijeForm)(f, f.rpSIF, f.SIFKategorijeGrupe)
+            For Each par In {({"Pica", "25"}), ({"Hrana", "15"})}
+                Klik(k.btnNovi)
+                k.txtAGP_NAZIV.Text = par(0)
+                k.ceAGP_MARZA.EditValue = CDec(par(1))
+                Klik(k.btnPrintaj)
+            Next
+            Klik(k.btnNovi)
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(k.btnPrintaj)))
+            Klik(k.btnIzlaz)
+            Sacekaj()
+        End Using
+        classArtikliKategorije.QueueGrupeArtikala(1)
+        Assert.Equal(25D, CDec(Polje(classArtikliKategorije.cacheGrupeArtikala, "AGP_NAZIV", "Pica", "AGP_MARZA")))
+        Assert.Equal(15D, CDec(Polje(classArtikliKategorije.cacheGrupeArtikala, "AGP_NAZIV", "Hrana", "AGP_MARZA")))
+        Assert.Equal(2, classArtikliKategorije.cacheGrupeArtikala.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Obrazac1450SavesTwoFormsAndOpensOneAgain()
+        Using f = Glavna()
+            Dim o = OtvoriSa(Of Obrazac1450Form)(f, f.rpALATI, f.ALObrazac1450)
+            For Each par In {({"101", "Firma A d.o.o."}), ({"102", "Firma B d.o.o."})}
+                Klik(o.btnNovi)
+                o.t04BR.Text = par(0)
+                o.t01A.Text = par(1)
+                Klik(o.btnPrintaj)
+            Next
+            Assert.Equal(2, o.GView.RowCount)
+            o.GView.FocusedRowHandle = o.GView.LocateByValue(0, o.col04BR, "102")
+            Klik(o.btnIzmjeni)
+            Assert.Equal("Firma B d.o.o.", o.t01A.Text)
+            Klik(o.btnIzlaz)
+            Klik(o.btnIzlaz)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub VirmaniSavesTwoOrdersThatTheScreenListsAgain()
+        Using f = Glavna()
+            Dim v = OtvoriSa(Of VirmaniForm)(f, f.rpALATI, f.ALVirmani)
+            For Each par In {({"Kupac d.o.o.", "Dobavljac d.o.o.", "150.50"}), ({"Kupac d.o.o.", "Elektroprivreda", "75"})}
+                Klik(v.btnNovi)
+                v.txtVI_UPLATIO.Text = par(0)
+                v.txtVI_PRIM.Text = par(1)
+                v.ceVI_KM.EditValue = Decimal.Parse(par(2), Globalization.CultureInfo.InvariantCulture)
+                Klik(v.btnIzmjeni)
+            Next
+            Assert.Equal(2, v.GView.RowCount)
+            Klik(v.btnIzlaz)
+            Dim ponovo = OtvoriSa(Of VirmaniForm)(f, f.rpALATI, f.ALVirmani)
+            Dim redovi = CType(ponovo.GControl.DataSource, DataTable).Rows.Cast(Of DataRow)()
+            Assert.Equal({"Dobavljac d.o.o.", "Elektroprivreda"}, redovi.Select(Function(r) Convert.ToString(r("VI_PRIM"))).OrderBy(Function(x) x))
+            Assert.Equal(225.5D, redovi.Sum(Function(r) CDec(r("VI_KM"))))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PutniNaloziSavesTwoOrdersAndWarnsOfAMissingDriver()
+        Using f = Glavna()
+            Dim p = OtvoriSa(Of PutniNaloziForm)(f, f.rpALATI, f.ALPutniNalozi)
+            For Each par In {({"0001/2026", "Marko Markovic", "Sarajevo"}), ({"0002/2026", "Ana Anic", "Mostar"})}
+                Klik(p.btnNovi)
+                p.txtPN_BROJ.Text = par(0)
+                p.txtPN_VOZAC.Text = par(1)
+                p.txtPN_UMJESTO.Text = par(2)
+                Assert.True(p.Snimi())
+            Next
+            Klik(p.btnNovi)
+            p.txtPN_BROJ.Text = "0003/2026"
+            Dim ok As Boolean = True
+            Assert.Equal(1, ZatvoriPoruke(Sub() ok = p.Snimi()))
+            Assert.False(ok)
+            Klik(p.btnIzlaz)
+            Dim ponovo = OtvoriSa(Of PutniNaloziForm)(f, f.rpALATI, f.ALPutniNalozi)
+            Assert.Equal(2, ponovo.GView.RowCount)
+            Assert.Equal("Mostar", Polje(CType(ponovo.GControl.DataSource, DataTable), "PN_BROJ", "0002/2026", "PN_UMJESTO"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PutniVozilaSavesTwoOrdersAndWarnsOfAMissingDriver()
+        Using f = Glavna()
+            Dim p = OtvoriSa(Of PutniVozilaForm)(f, f.rpALATI, f.ALPutniVozila)
+            For Each par In {({"0001/2026", "Marko Markovic", "Sarajevo - Zenica"}), ({"0002/2026", "Ana Anic", "Mostar - Split"})}
+                Klik(p.btnNovi)
+                p.txtPV_BROJ.Text = par(0)
+                p.txtPV_VOZAC.Text = par(1)
+                p.txtPV_RELACIJA.Text = par(2)
+                Assert.True(p.Snimi())
+            Next
+            Klik(p.btnNovi)
+            p.txtPV_BROJ.Text = "0003/2026"
+            Dim ok As Boolean = True
+            Assert.Equal(1, ZatvoriPoruke(Sub() ok = p.Snimi()))
+            Assert.False(ok)
+            Klik(p.btnIzlaz)
+            Dim ponovo = OtvoriSa(Of PutniVozilaForm)(f, f.rpALATI, f.ALPutniVozila)
+            Assert.Equal(2, ponovo.GView.RowCount)
+            Assert.Equal("Mostar - Split", Polje(CType(ponovo.GControl.DataSource, DataTable), "PV_BROJ", "0002/2026", "PV_RELACIJA"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CirkularnaPismaSavesTwoLettersAndWarnsOfAMissingSubject()
+        Using f = Glavna()
+            Dim c = OtvoriSa(Of CirkularnaPismaForm)(f, f.rpALATI, f.ALCirkularnaPisma)
+            Dim idovi As New List(Of Integer)
+            For Each par In {({"1/2026", "Nove cijene", "Od 1.2. vrijede nove cijene."}), ({"2/2026", "Radno vrijeme", "Za praznike ne radimo."})}
+                Klik(c.btnNovi)
+                c.txtBROJ.Text = par(0)
+                c.txtPREDMET.Text = par(1)
+                c.meTEKST.Text = par(2)
+                idovi.Add(c.Snimi())
+            Next
+            Assert.DoesNotContain(0, idovi)
+            Klik(c.btnNovi)
+            c.txtBROJ.Text = "3/2026"
+            Dim id As Integer = -1
+            Assert.Equal(1, ZatvoriPoruke(Sub() id = c.Snimi()))
+            Assert.Equal(0, id)
+            Klik(c.btnIzlaz)
+            Dim ponovo = OtvoriSa(Of CirkularnaPismaForm)(f, f.rpALATI, f.ALCirkularnaPisma)
+            Assert.Equal(2, ponovo.GView.RowCount)
+            ponovo.UcitajPismo(idovi(1))
+            Assert.Equal("Radno vrijeme", ponovo.txtPREDMET.Text)
+            Assert.Equal("Za praznike ne radimo.", ponovo.meTEKST.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PutniTeretniSavesTwoOrdersAndWarnsOfAMissingDriver()
+        Using f = Glavna()
+            Dim p = OtvoriSa(Of PutniVozilaTeretniForm)(f, f.rpALATI, f.ALPutniTeretni)
+            For Each par In {({"0001/2026", "Marko Markovic", "Sarajevo - Ploce"}), ({"0002/2026", "Ana Anic", "Tuzla - Beograd"})}
+                Klik(p.btnNovi)
+                p.txtPV_BROJ.Text = par(0)
+                p.txtPV_VOZAC.Text = par(1)
+                p.txtPV_RELACIJA.Text = par(2)
+                Klik(p.btnIzmjeni)
+            Next
+            Klik(p.btnNovi)
+            p.txtPV_BROJ.Text = "0003/2026"
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(p.btnIzmjeni)))
+            Klik(p.btnIzlaz)
+            Klik(p.btnIzlaz)
+            Dim ponovo = OtvoriSa(Of PutniVozilaTeretniForm)(f, f.rpALATI, f.ALPutniTeretni)
+            Assert.Equal(2, ponovo.GView.RowCount)
+            Assert.Equal("Tuzla - Beograd", Polje(CType(ponovo.GControl.DataSource, DataTable), "PV_BROJ", "0002/2026", "PV_RELACIJA"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PutniInoSavesTwoOrdersAndWarnsOfAMissingTraveller()
+        Using f = Glavna()
+            Dim p = OtvoriSa(Of PutniInoForm)(f, f.rpALATI, f.ALPutniIno)
+            For Each par In {({"0001/2026", "Marko Markovic", "Bec"}), ({"0002/2026", "Ana Anic", "Minhen"})}
+                Klik(p.btnNovi)
+                p.txtPI_BROJ.Text = par(0)
+                p.txtPI_GOSP.Text = par(1)
+                p.txtPI_PRAVAC.Text = par(2)
+                Klik(p.btnPrintaj)
+            Next
+            Klik(p.btnNovi)
+            p.txtPI_BROJ.Text = "0003/2026"
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(p.btnPrintaj)))
+            Klik(p.btnIzlaz)
+            Klik(p.btnIzlaz)
+            Dim ponovo = OtvoriSa(Of PutniInoForm)(f, f.rpALATI, f.ALPutniIno)
+            Assert.Equal(2, ponovo.GView.RowCount)
+            Assert.Equal("Minhen", Polje(CType(ponovo.GControl.DataSource, DataTable), "PI_BROJ", "0002/2026", "PI_PRAVAC"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BudzetSavesTwoAccountsAndWarnsOfAMissingAccount()
+        Using f = Glavna()
+            classKonta.QueueKonta(1)
+            Konto("6100", "Troskovi plata")
+            Konto("6200", "Troskovi materijala")
+            Dim b = OtvoriSa(Of KontaBudzetForm)(f, f.rpSIF, f.SIFBudzet)
+            For Each par In {({"6100", "1200"}), ({"6200", "600"})}
+                Klik(b.btnNovi)
+                b.txtKonto.Text = par(0)
+                b.ceB01.EditValue = CDec(par(1))
+                b.ceB02.EditValue = CDec(par(1))
+                Klik(b.btnPrintaj)
+            Next
+            Klik(b.btnNovi)
+            b.ceB01.EditValue = 100D
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(b.btnPrintaj)))
+            Klik(b.btnIzlaz)
+            Assert.Equal(2, b.GView.RowCount)
+            Dim redovi = CType(b.GControl.DataSource, DataTable)
+            Assert.Equal(1200D, CDec(Polje(redovi, "KONTO", "6100", "B02")))
+            Assert.Equal(600D, CDec(Polje(redovi, "KONTO", "6200", "B01")))
+        End Using
+    End Sub
+
+    ''' <summary>An account of the chart, saved through the program's own classKonta (as KontniPlanForm saves it), for screens that look accounts up.</summary>
+    Private Shared Sub Konto(ByVal sifra As String, ByVal naziv As String)
+        Dim red = classKonta.cacheKonta.NewRow
+        red("K_KONTO") = sifra
+        red("K_OPISKONTA") = naziv
+        red("K_TIPKONTA") = 0S
+        red("K_Aktivno") = True
+        Assert.True(classKonta.Snimi(True, red))
+    End Sub
+
+    Private Shared Sub NapustiPolje(ByVal c As Control)
+        GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub NaciniPlacanjaSavesTwoWaysAndWarnsOfAnEmptyName()
+        Using f = Glavna()
+            classKonta.QueueKonta(1)
+            classNaciniPlacanja.QueueNaciniPlacanja(1)
+            Konto("2040", "Potrazivanja po karticama")
+            Dim n = OtvoriSa(Of NaciniPlacanjaForm)(f, f.rpSIF, f.SIFNaciniPlacanja)
+            For Each par In {({"Gotovina", "0"}), ({"Visa", "1"})}
+                Klik(n.btnNovi)
+                n.txtNP_NAZIV.Text = par(0)
+                n.txtNP_KONTO.Text = "2040"
+                NapustiPolje(n.txtNP_KONTO)
+                n.cboNP_TIP.EditValue = CShort(par(1))
+                Klik(n.btnPrintaj)
+            Next
+            Klik(n.btnNovi)
+            n.txtNP_KONTO.Text = "2040"
+            NapustiPolje(n.txtNP_KONTO)
+            n.cboNP_TIP.EditValue = 0S
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(n.btnPrintaj)))
+            Klik(n.btnIzlaz)
+            Sacekaj()
+        End Using
+        classNaciniPlacanja.QueueNaciniPlacanja(1)
+        Assert.Equal("2040", Polje(classNaciniPlacanja.cacheNaciniPlacanja, "NP_NAZIV", "Visa", "NP_KONTO"))
+        Assert.Equal(1, CInt(Polje(classNaciniPlacanja.cacheNaciniPlacanja, "NP_NAZIV", "Visa", "NP_TIP")))
+        Assert.Equal(2, classNaciniPlacanja.cacheNaciniPlacanja.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub PoslovnePolitikeListEachTheirKindOfPolicies()
+        Using f = Glavna()
+            classPolitike.QueuePolitike_Stream(1)
+            Dim nove = classPolitike.cachePolitike.Clone()
+            nove.PrimaryKey = Nothing
+            For Each par In {({"0", "Kupci 5%"}), ({"1", "Dobavljaci 3%"}), ({"2", "Interne 1%"})}
+                Dim red = nove.NewRow
+                red("POL_ID") = 0
+                red("POL_NAZIV") = par(1)
+                red("POL_KUPACDOBAVLJAC") = CInt(par(0))
+                red("POL_AKTIVNO") = 1
+                nove.Rows.Add(red)
+            Next
+            Dim wizard As New classPolitike
+            wizard.Snimi(nove)
+            Assert.Equal(3, classPolitike.cachePolitike.Rows.Count)
+            For Each par In {Tuple.Create(CObj(f.SIFPoslovnePolitike), "Kupci 5%"), Tuple.Create(CObj(f.SIFPoslovnePolitikeDOB), "Dobavljaci 3%"), Tuple.Create(CObj(f.SIFPoslovnePolitikeInterne), "Interne 1%")}
+                Dim p = OtvoriSa(Of PolitikeForm)(f, f.rpSIF, par.Item1)
+                Assert.Equal(1, p.GView.RowCount)
+                Assert.Equal(par.Item2, p.GView.GetRowCellValue(0, "POL_NAZIV"))
+                Klik(p.btnIzlaz)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GrupeKarticaSavesTwoGroupsAndWarnsOfAnEmptyName()
+        Using f = Glavna()
+            Dim g = OtvoriSa(Of MALGrupeKartica)(f, f.rpALATI, f.ALMalCardGrupe)
+            For Each naziv In {"Zlatna kartica", "Srebrna kartica"}
+                Klik(g.btnNovi)
+                g.txtNaziv.Text = naziv
+                Assert.True(g.Snimi() > 0)
+            Next
+            Klik(g.btnNovi)
+            Dim rez As Integer = 0
+            Assert.Equal(1, ZatvoriPoruke(Sub() rez = g.Snimi()))
+            Assert.Equal(-1, rez)
+            Assert.Equal(2, g.GVGrupe.RowCount)
+            Dim nazivi = CType(g.GCGrupe.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("MKG_NAZIV"))).OrderBy(Function(x) x)
+            Assert.Equal({"Srebrna kartica", "Zlatna kartica"}, nazivi)
+            Klik(g.btnIzlaz)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OProgramuShowsTheProgramAndTheSignedInCompany()
+        Using f = Glavna()
+            Dim firma As String = Nothing
+            Dim verzija As String = Nothing
+            Using t As New Timer With {.Interval = 100}
+                AddHandler t.Tick, Sub()
+                                       Dim o = Application.OpenForms.OfType(Of AboutForm)().FirstOrDefault()
+                                       If o Is Nothing OrElse Not o.Visible Then Exit Sub
+                                       firma = o.lblFirma.Text
+                                       verzija = o.lblVerzija.Text
+                                       Klik(o.btnOK)
+                                   End Sub
+                t.Start()
+                Klikni(f, f.rpALATI, f.btnPOMOProgramu)
+                t.Stop()
+            End Using
+            Assert.Equal(NullToPrazno(gNaslovMainForme), firma)
+            Assert.Equal(GetType(MainForm).Assembly.GetName().Version.ToString(), verzija)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ZadrugeInAndOutNameTheirPartnerAsCustomerAndSupplier()
+        Using f = Glavna()
+            For Each par In {Tuple.Create(CObj(f.btnALUlazZadruge), 2137, 497), Tuple.Create(CObj(f.btnALIzlazZadruge), 2138, 495)}
+                Dim z = OtvoriSa(Of ZadrugeForm)(f, f.rpALATI, par.Item1)
+                Assert.Equal(LR(2835, -1) & " - " & LR(par.Item2, -1), z.Text)
+                Assert.Equal(LR(par.Item3, -1), z.lblKupac.Text)
+                Klik(z.btnIzlaz)
+            Next
+        End Using
     End Sub
 
 End Class
