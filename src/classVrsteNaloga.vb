@@ -264,7 +264,7 @@ Public Class classVrsteNaloga
         Dim d As Date = Nothing
         If cacheVrsteNaloga_Tip = 2 Then
             d = cacheVrsteNaloga_Datum
-            Dim CheckSumResult As Boolean = Del_CheckSum_Create(cacheVrsteNaloga, "VN", "VN")
+            Dim CheckSumResult As String = Del_CheckSum_Create(cacheVrsteNaloga, "VN", "VN")
         End If
 
         Dim myService As New CloudRefreshByte.CloudRefreshByteClient()

@@ -114,8 +114,17 @@ Public Class Store
                 For Each p In skalari.Where(Function(x) Not TypeOf x.Value Is Boolean)
                     red.Columns.Add(p.Key, p.Value.GetType())
                 Next
+                Dim vrijednosti = red.Columns.Cast(Of DataColumn)().Select(Function(c) ulaz(c.ColumnName)).ToArray()
+                ' A family whose table the seed names keeps the values in that table's columns, in the order sent.
+                Dim sema = Kept(firma, porodica, False)
+                If sema IsNot Nothing AndAlso sema.Tables.Count > 0 AndAlso red.Columns.Count > 0 AndAlso sema.Tables(0).Columns.Count >= red.Columns.Count Then
+                    red.TableName = sema.Tables(0).TableName
+                    For i = 0 To red.Columns.Count - 1
+                        red.Columns(i).ColumnName = sema.Tables(0).Columns(i).ColumnName
+                    Next
+                End If
                 If red.Columns.Count > 0 Then
-                    red.Rows.Add(red.Columns.Cast(Of DataColumn)().Select(Function(c) ulaz(c.ColumnName)).ToArray())
+                    red.Rows.Add(vrijednosti)
                     podaci.Add(red)
                 End If
             End If

@@ -33,9 +33,20 @@ Namespace DevExpress.XtraBars.Ribbon
         Friend MenuItem As ToolStripMenuItem
 
         Public ReadOnly Property ItemLinks As New BarItemLinkCollection
-        Public Property Text As String = ""
         Public Property Name As String
         Public Property CaptionButtonVisible As DefaultBoolean
+
+        ' A caption set after the menu was built (the program's language texts) shows in the menu.
+        Private _text As String = ""
+        Public Property Text As String
+            Get
+                Return _text
+            End Get
+            Set(value As String)
+                _text = value
+                If MenuItem IsNot Nothing Then MenuItem.Text = value
+            End Set
+        End Property
         Public Property AllowTextClipping As Boolean = True
         Public Property State As RibbonPageGroupState
 
@@ -74,8 +85,19 @@ Namespace DevExpress.XtraBars.Ribbon
         Friend MenuItem As ToolStripMenuItem
 
         Public ReadOnly Property Groups As New RibbonPageGroupCollection
-        Public Property Text As String = ""
         Public Property Name As String
+
+        ' A caption set after the menu was built (the program's language texts) shows in the menu.
+        Private _text As String = ""
+        Public Property Text As String
+            Get
+                Return _text
+            End Get
+            Set(value As String)
+                _text = value
+                If MenuItem IsNot Nothing Then MenuItem.Text = value
+            End Set
+        End Property
 
         Public Property Visible As Boolean
             Get

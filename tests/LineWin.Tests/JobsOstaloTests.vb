@@ -1,0 +1,64 @@
+Imports System.Windows.Forms
+Imports LineWin
+
+' The jobs of the HOTEL, REAL (real estate), BUILD and SV (vehicle service) pages as the program runs them: the main
+' window started as after sign-in, the page's licence flag given, the ribbon click of MainForm opens the screen, the
+' screen takes two new items and once a mistake its code checks, and the stand-in cloud server (stubs/CloudServer,
+' in-process on 127.0.0.1) keeps what was saved; the program's own reload reads it back.
+Public Class JobsOstaloTests
+    Implements IDisposable
+
+    Private ReadOnly server As CloudServer.Server
+
+    Public Sub New()
+        Prijavi()
+        server = StandInServer()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        server.Stop()
+    End Sub
+
+    ''' <summary>
+    ''' The main window as the program starts it for the signed-in user (the company choice closed, which keeps the
+    ''' company; the code lists load), then the licence flags of the four pages; a screen it opens loads once shown.
+    ''' </summary>
+    Private Shared Function Glavna() As MainForm
+        gAutoLoginKorisnik = "admin"
+        gAutoLoginPassword = "admin123"
+        Dim f As New MainForm
+        ZatvoriPoruke(Sub() f.Show())
+        GL_HOTEL = 1 : GL_REAL = 1 : GL_BUILD = 1 : GL_SERVISI = 1
+        f.DefinicijaPravaPoLicenci()
+        Return f
+    End Function
+
+    Private Shared Function Kolona(ByVal g As DevExpress.XtraGrid.Views.Grid.GridView, ByVal kol As DevExpress.XtraGrid.Columns.GridColumn) As List(Of String)
+        Return Enumerable.Range(0, g.RowCount).Select(Function(i) Convert.ToString(g.GetRowCellValue(i, kol))).ToList()
+    End Function
+
+    <Fact>
+    Public Sub SVKaroserijaSavesTwoBodyShapesRenamesOneAndKeepsTheEditOpenForAnEmptyName()
+        Using f = Glavna()
+            Dim k = Otvori(Of SVKaroserija)(f, f.rpSERVISI, f.btnSV_Karoserija)
+            For Each naziv In {"Limuzina", "Karavan"}
+                Klik(k.btnNovi)
+                k.txtNaziv.Text = naziv
+                Klik(k.btnPrintaj)
+                Assert.False(k.PNL.Visible)
+            Next
+            Klik(k.btnNovi)
+            Klik(k.btnPrintaj)
+            Assert.True(k.PNL.Visible)
+            Klik(k.btnIzlaz)
+            Assert.Equal({"Limuzina", "Karavan"}, Kolona(k.GView, k.colOB_NAZIV).OrderByDescending(Function(x) x.Length))
+            k.GView.FocusedRowHandle = Kolona(k.GView, k.colOB_NAZIV).IndexOf("Karavan")
+            Klik(k.btnIzmjeni)
+            k.txtNaziv.Text = "Hecbek"
+            Klik(k.btnPrintaj)
+            Assert.Equal({"Hecbek", "Limuzina"}, Kolona(k.GView, k.colOB_NAZIV).OrderBy(Function(x) x))
+            k.Close()
+        End Using
+    End Sub
+
+End Class
