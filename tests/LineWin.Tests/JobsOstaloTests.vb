@@ -1,3 +1,4 @@
+Imports System.IO
 Imports System.Windows.Forms
 Imports LineWin
 
@@ -12,8 +13,21 @@ Public Class JobsOstaloTests
 
     Public Sub New()
         Prijavi()
-        server = StandInServer()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, Skladista(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
     End Sub
+
+    ''' <summary>
+    ''' A seed folder with the company's retail warehouses (the hotel's front desk and minibar take them): the program
+    ''' has no save of a warehouse.
+    ''' </summary>
+    Private Shared Function Skladista() As String
+        Dim folder = Path.Combine(Path.GetTempPath(), "JobsOstaloSeed")
+        Directory.CreateDirectory(folder)
+        File.WriteAllText(Path.Combine(folder, "Sklad.xml"), "<Sklad><tblSklad><SKL_ID>10</SKL_ID><SKL_NAZIV>Recepcija</SKL_NAZIV><SKL_VRSTA_SKLADISTA>2</SKL_VRSTA_SKLADISTA></tblSklad>" &
+                          "<tblSklad><SKL_ID>11</SKL_ID><SKL_NAZIV>Minibar</SKL_NAZIV><SKL_VRSTA_SKLADISTA>2</SKL_VRSTA_SKLADISTA></tblSklad></Sklad>")
+        Return folder
+    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         server.Stop()
@@ -58,6 +72,39 @@ Public Class JobsOstaloTests
             Klik(k.btnPrintaj)
             Assert.Equal({"Hecbek", "Limuzina"}, Kolona(k.GView, k.colOB_NAZIV).OrderBy(Function(x) x))
             k.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub HotelObjektiSavesTwoPropertiesWarnsOfAnEmptyNameAndMakesOneTheFrontDesk()
+        gHotel_ObjekatID = ""
+        Using f = Glavna()
+            Assert.Equal(1, ZatvoriPoruke(Sub() KlikniMeni(f, f.rpHOTEL, f.hotEvents)))
+            Assert.Empty(f.MdiChildren)
+            Dim o = Otvori(Of ObjektiForm)(f, f.rpHOTEL, f.hotObjekti)
+            For Each par In {({"1", "Hotel Jadran"}), ({"2", "Hotel Neretva"})}
+                Klik(o.btnNovi)
+                o.txtID.Text = par(0)
+                o.txtNaziv.Text = par(1)
+                o.cboKonto.EditValue = "10"
+                o.cboKontoMini.EditValue = "11"
+                Klik(o.btnPrintaj)
+                Assert.False(o.xTC.Visible)
+            Next
+            Klik(o.btnNovi)
+            o.txtID.Text = "3"
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(o.btnPrintaj)))
+            Assert.True(o.xTC.Visible)
+            Klik(o.btnIzlaz)
+            o.Close()
+            o = Otvori(Of ObjektiForm)(f, f.rpHOTEL, f.hotObjekti)
+            Assert.Equal({"Hotel Jadran", "Hotel Neretva"}, Kolona(o.GView, o.col_NAZIV).OrderBy(Function(x) x))
+            o.GView.FocusedRowHandle = Kolona(o.GView, o.col_ID).IndexOf("2")
+            Klik(o.btnIzmjeni)
+            Klik(o.cmdDefault)
+            Assert.Equal("2", gHotel_ObjekatID)
+            Assert.EndsWith("(Front Desk:2)", o.Text)
+            o.Close()
         End Using
     End Sub
 
