@@ -109,9 +109,9 @@ Public Class Store
             Dim id As Object = Nothing
             Dim podaci = ulaz.Values.Where(Function(v) TypeOf v Is DataSet OrElse TypeOf v Is DataTable).ToList()
             If vrsta = VrstaOperacije.Snimanje AndAlso podaci.Count = 0 Then
-                ' A save of plain values keeps them as one row; flags such as isNew are not data.
+                ' A save of plain values (and dates) keeps them as one row; flags such as isNew are not data.
                 Dim red As New DataTable(porodica)
-                For Each p In skalari.Where(Function(x) Not TypeOf x.Value Is Boolean)
+                For Each p In ulaz.Where(Function(x) skalari.Contains(x) OrElse (TypeOf x.Value Is Date AndAlso Not povratni.Contains(x.Key))).Where(Function(x) Not TypeOf x.Value Is Boolean)
                     red.Columns.Add(p.Key, p.Value.GetType())
                 Next
                 Dim vrijednosti = red.Columns.Cast(Of DataColumn)().Select(Function(c) ulaz(c.ColumnName)).ToArray()

@@ -108,4 +108,46 @@ Public Class JobsOstaloTests
         End Using
     End Sub
 
+    ''' <summary>The hotel property the hotel screens work on, saved and chosen through the property list.</summary>
+    Private Shared Sub Hotel(ByVal f As MainForm)
+        Dim o = Otvori(Of ObjektiForm)(f, f.rpHOTEL, f.hotObjekti)
+        If o.GView.RowCount = 0 Then
+            Klik(o.btnNovi)
+            o.txtID.Text = "1"
+            o.txtNaziv.Text = "Hotel Jadran"
+            o.cboKonto.EditValue = "10"
+            o.cboKontoMini.EditValue = "11"
+            Klik(o.btnPrintaj)
+        End If
+        o.GView.FocusedRowHandle = 0
+        Klik(o.btnIzmjeni)
+        Klik(o.cmdDefault)
+        o.Close()
+    End Sub
+
+    <Fact>
+    Public Sub HotelEventsSavesTwoEventsOfThePropertyAndWarnsOfAnEmptyName()
+        Using f = Glavna()
+            Hotel(f)
+            Dim ev = Otvori(Of EventsForm)(f, f.rpHOTEL, f.hotEvents)
+            For Each par In {({"Sajam turizma", "10"}), ({"Koncert", "3"})}
+                Klik(ev.btnNovi)
+                ev.txtNaziv.Text = par(0)
+                ev.txtDoDat.EditValue = Today.AddDays(CInt(par(1)))
+                ev.txtNapomena.Text = "grupa " & par(0)
+                Klik(ev.btnPrintaj)
+            Next
+            Klik(ev.btnNovi)
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(ev.btnPrintaj)))
+            Klik(ev.btnIzlaz)
+            ev.Close()
+            ev = Otvori(Of EventsForm)(f, f.rpHOTEL, f.hotEvents)
+            Assert.Equal({"Koncert", "Sajam turizma"}, Kolona(ev.GView, ev.col_NAZIV).OrderBy(Function(x) x))
+            Dim i = Kolona(ev.GView, ev.col_NAZIV).IndexOf("Sajam turizma")
+            Assert.Equal(Today.AddDays(10), CDate(ev.GView.GetRowCellValue(i, ev.col_DODAT)).Date)
+            Assert.Equal("grupa Sajam turizma", ev.GView.GetRowCellValue(i, ev.col_NAPOMENA))
+            ev.Close()
+        End Using
+    End Sub
+
 End Class
