@@ -24,8 +24,8 @@ Public Class JobsOstaloTests
     Private Shared Function Skladista() As String
         Dim folder = Path.Combine(Path.GetTempPath(), "JobsOstaloSeed")
         Directory.CreateDirectory(folder)
-        File.WriteAllText(Path.Combine(folder, "Sklad.xml"), "<Sklad><tblSklad><SKL_ID>10</SKL_ID><SKL_NAZIV>Recepcija</SKL_NAZIV><SKL_VRSTA_SKLADISTA>2</SKL_VRSTA_SKLADISTA></tblSklad>" &
-                          "<tblSklad><SKL_ID>11</SKL_ID><SKL_NAZIV>Minibar</SKL_NAZIV><SKL_VRSTA_SKLADISTA>2</SKL_VRSTA_SKLADISTA></tblSklad></Sklad>")
+        File.WriteAllText(Path.Combine(folder, "Sklad.xml"), "<Sklad><tblSklad><SKL_ID>10</SKL_ID><SKL_NAZIV>Recepcija</SKL_NAZIV><SKL_VRSTA_SKLADISTA>2</SKL_VRSTA_SKLADISTA><SKL_AKTIVNO>true</SKL_AKTIVNO></tblSklad>" &
+                          "<tblSklad><SKL_ID>11</SKL_ID><SKL_NAZIV>Minibar</SKL_NAZIV><SKL_VRSTA_SKLADISTA>2</SKL_VRSTA_SKLADISTA><SKL_AKTIVNO>true</SKL_AKTIVNO></tblSklad></Sklad>")
         Return folder
     End Function
 
@@ -147,6 +147,35 @@ Public Class JobsOstaloTests
             Assert.Equal(Today.AddDays(10), CDate(ev.GView.GetRowCellValue(i, ev.col_DODAT)).Date)
             Assert.Equal("grupa Sajam turizma", ev.GView.GetRowCellValue(i, ev.col_NAPOMENA))
             ev.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RealObjektiSavesTwoObjectsWithTheirAreaAndWarnsOfAMissingWarehouse()
+        Using f = Glavna()
+            Dim o = Otvori(Of RealObjektiForm)(f, f.rpREAL, f.realObjekti)
+            For Each par In {({"1", "Poslovni centar", "1250.5"}), ({"2", "Stambena zgrada", "830"})}
+                Klik(o.btnNovi)
+                o.txtID.Text = par(0)
+                o.txtNaziv.Text = par(1)
+                o.cboSkladiste.EditValue = 10
+                o.cePovrsina.EditValue = CDec(par(2))
+                Klik(o.btnPrintaj)
+                Assert.False(o.xTC.Visible)
+            Next
+            Klik(o.btnNovi)
+            o.txtID.Text = "3"
+            o.txtNaziv.Text = "Garaza"
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(o.btnPrintaj)))
+            Assert.True(o.xTC.Visible)
+            Klik(o.btnIzlaz)
+            o.Close()
+            o = Otvori(Of RealObjektiForm)(f, f.rpREAL, f.realObjekti)
+            Assert.Equal({"Poslovni centar", "Stambena zgrada"}, Kolona(o.GView, o.col_NAZIV).OrderBy(Function(x) x))
+            Dim i = Kolona(o.GView, o.col_ID).IndexOf("1")
+            Assert.Equal(1250.5D, CDec(o.GView.GetRowCellValue(i, o.col_Povrsina)))
+            Assert.Equal(10, CInt(o.GView.GetRowCellValue(i, o.col_KONTO)))
+            o.Close()
         End Using
     End Sub
 
