@@ -98,6 +98,8 @@ Public Class Store
         Dim vrsta = Razlozi(op.Name, porodica)
         ' The real-estate objects and the hotel's properties share their operations' names: kept apart.
         If op.Contract = "ICloudReal" AndAlso porodica = "Objekti" Then porodica = "RealObjekti"
+        ' A read of a family's zipped bytes (Materijal_PopulateGrid_Byte) reads the family (Materijal).
+        If porodica.EndsWith("_Byte", StringComparison.OrdinalIgnoreCase) Then porodica = porodica.Substring(0, porodica.Length - 5)
         Dim firma = ulaz.Where(Function(p) p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) >= 0 AndAlso TypeOf p.Value Is String).Select(Function(p) CStr(p.Value)).FirstOrDefault()
         If firma Is Nothing Then firma = ""
         ' The values sent (not the ByRef ones, which come back): scalars filter a read or a delete, and a save of scalars alone keeps them.

@@ -12,6 +12,10 @@ Public Class JobsOstaloTests
     Private ReadOnly server As CloudServer.Server
 
     Public Sub New()
+        ' The code lists' local copies in a folder of these tests' own (the tests of other parts keep theirs).
+        Dim dokumenti = Path.Combine(Path.GetTempPath(), "JobsOstaloDocs")
+        If Directory.Exists(dokumenti) Then Directory.Delete(dokumenti, True)
+        gMyDocFolder = dokumenti & "\"
         Prijavi()
         server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, Skladista(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
         server.Start()
@@ -176,6 +180,57 @@ Public Class JobsOstaloTests
             Assert.Equal(1250.5D, CDec(o.GView.GetRowCellValue(i, o.col_Povrsina)))
             Assert.Equal(10, CInt(o.GView.GetRowCellValue(i, o.col_KONTO)))
             o.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BuildMaterijaliSavesTwoMaterialsAndWarnsOfAMissingUnit()
+        Using f = Glavna()
+            Dim m = Otvori(Of BuildMaterijalSifrarnnik)(f, f.rpBuild, f.buildMaterijali)
+            For Each par In {({"M01", "Cement PC 42.5", "kg"}), ({"M02", "Armatura fi 12", "t"})}
+                Klik(m.btnNovi)
+                m.txtMaterijalID.Text = par(0)
+                m.txtNaziv.Text = par(1)
+                m.txtJM.Text = par(2)
+                Klik(m.btnPrintaj)
+                Assert.False(m.xTC.Visible)
+            Next
+            Klik(m.btnNovi)
+            m.txtMaterijalID.Text = "M03"
+            m.txtNaziv.Text = "Pijesak"
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(m.btnPrintaj)))
+            Klik(m.btnIzlaz)
+            m.Close()
+            m = Otvori(Of BuildMaterijalSifrarnnik)(f, f.rpBuild, f.buildMaterijali)
+            Assert.Equal({"M01", "M02"}, Kolona(m.GView, m.col_MaterijalID).OrderBy(Function(x) x))
+            Assert.Equal("t", m.GView.GetRowCellValue(Kolona(m.GView, m.col_MaterijalID).IndexOf("M02"), m.col_JM))
+            m.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BuildMasineSavesTwoMachinesWithTheirPriceAndWarnsOfAMissingName()
+        Using f = Glavna()
+            Dim m = Otvori(Of BuildMasineSifrarnnik)(f, f.rpBuild, f.buildMasine)
+            For Each par In {({"B1", "Bager", "h", "85"}), ({"K1", "Kran", "h", "120"})}
+                Klik(m.btnNovi)
+                m.txtMasinaID.Text = par(0)
+                m.txtNaziv.Text = par(1)
+                m.txtJM.Text = par(2)
+                m.ceCijena.EditValue = CDec(par(3))
+                Klik(m.btnPrintaj)
+                Assert.False(m.xTC.Visible)
+            Next
+            Klik(m.btnNovi)
+            m.txtMasinaID.Text = "V1"
+            m.txtJM.Text = "h"
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(m.btnPrintaj)))
+            Klik(m.btnIzlaz)
+            m.Close()
+            m = Otvori(Of BuildMasineSifrarnnik)(f, f.rpBuild, f.buildMasine)
+            Assert.Equal({"Bager", "Kran"}, Kolona(m.GView, m.col_Naziv).OrderBy(Function(x) x))
+            Assert.Equal(120D, CDec(m.GView.GetRowCellValue(Kolona(m.GView, m.col_MasinaID).IndexOf("K1"), m.col_Cijena)))
+            m.Close()
         End Using
     End Sub
 
