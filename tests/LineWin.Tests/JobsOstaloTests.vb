@@ -22,18 +22,27 @@ Public Class JobsOstaloTests
     End Sub
 
     ''' <summary>
-    ''' A seed folder with the company's retail warehouses (the hotel's front desk and minibar take them): the program
-    ''' has no save of a warehouse.
+    ''' A seed folder with the company's retail warehouses (the hotel's front desk and minibar take them; the program
+    ''' has no save of a warehouse) and one organisational unit (the business premises' unit).
     ''' </summary>
     Private Shared Function Skladista() As String
         Dim folder = Path.Combine(Path.GetTempPath(), "JobsOstaloSeed")
         Directory.CreateDirectory(folder)
         File.WriteAllText(Path.Combine(folder, "Sklad.xml"), "<Sklad><tblSklad><SKL_ID>10</SKL_ID><SKL_NAZIV>Recepcija</SKL_NAZIV><SKL_VRSTA_SKLADISTA>2</SKL_VRSTA_SKLADISTA><SKL_AKTIVNO>true</SKL_AKTIVNO></tblSklad>" &
                           "<tblSklad><SKL_ID>11</SKL_ID><SKL_NAZIV>Minibar</SKL_NAZIV><SKL_VRSTA_SKLADISTA>2</SKL_VRSTA_SKLADISTA><SKL_AKTIVNO>true</SKL_AKTIVNO></tblSklad></Sklad>")
+        File.WriteAllText(Path.Combine(folder, "ObrJed.xml"), "<ObrJed><tblObrJed><OJ_ID>1</OJ_ID><OJ_NAZIV>Centrala</OJ_NAZIV><OJ_Aktivno>1</OJ_Aktivno></tblObrJed></ObrJed>")
         Return folder
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        ' The main window's code-list loads on worker threads get their answers before the server stops.
+        Dim najvise, io, slobodno As Integer
+        Threading.ThreadPool.GetMaxThreads(najvise, io)
+        Dim zauzeto = Function()
+                          Threading.ThreadPool.GetAvailableThreads(slobodno, io)
+                          Return najvise - slobodno
+                      End Function
+        SacekajDok(Function() zauzeto() <= 1)
         server.Stop()
     End Sub
 
@@ -231,6 +240,68 @@ Public Class JobsOstaloTests
             Assert.Equal({"Bager", "Kran"}, Kolona(m.GView, m.col_Naziv).OrderBy(Function(x) x))
             Assert.Equal(120D, CDec(m.GView.GetRowCellValue(Kolona(m.GView, m.col_MasinaID).IndexOf("K1"), m.col_Cijena)))
             m.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SVVrsteVozilaSavesTwoVehicleKindsAndKeepsTheEditOpenForAnEmptyName()
+        Using f = Glavna()
+            Dim v = Otvori(Of SVVrsteVozila)(f, f.rpSERVISI, f.btnSV_Vrste)
+            For Each naziv In {"Putnicko", "Teretno"}
+                Klik(v.btnNovi)
+                v.txtNaziv.Text = naziv
+                Klik(v.btnPrintaj)
+                Assert.False(v.PNL.Visible)
+            Next
+            Klik(v.btnNovi)
+            Klik(v.btnPrintaj)
+            Assert.True(v.PNL.Visible)
+            Klik(v.btnIzlaz)
+            v.Close()
+            v = Otvori(Of SVVrsteVozila)(f, f.rpSERVISI, f.btnSV_Vrste)
+            Assert.Equal({"Putnicko", "Teretno"}, Kolona(v.GView, v.colVV_NAZIV).OrderBy(Function(x) x))
+            v.Close()
+        End Using
+    End Sub
+
+    ''' <summary>A real-estate object saved through the program's object list.</summary>
+    Private Shared Sub RealObjekat(ByVal f As MainForm, ByVal id As String, ByVal naziv As String)
+        Dim o = Otvori(Of RealObjektiForm)(f, f.rpREAL, f.realObjekti)
+        Klik(o.btnNovi)
+        o.txtID.Text = id
+        o.txtNaziv.Text = naziv
+        o.cboSkladiste.EditValue = 10
+        Klik(o.btnPrintaj)
+        o.Close()
+    End Sub
+
+    <Fact>
+    Public Sub RealPoslovniProstoriSavesTwoPremisesOfAnObjectAndWarnsOfAMissingNumber()
+        Using f = Glavna()
+            RealObjekat(f, "1", "Poslovni centar")
+            Dim p = Otvori(Of PoslovniProstoriForm)(f, f.rpREAL, f.realPoslovni)
+            Assert.Equal(1, p.GridView1.RowCount)
+            For Each par In {({"101", "Ured prizemlje", "45.5"}), ({"201", "Ured sprat", "60"})}
+                Klik(p.btnNovi)
+                p.txtBroj.Text = par(0)
+                p.txtNaziv.Text = par(1)
+                p.cePovrsina.EditValue = CDec(par(2))
+                p.cboObrJed.EditValue = "1"
+                Klik(p.btnPrintaj)
+            Next
+            Klik(p.btnNovi)
+            p.txtNaziv.Text = "Skladiste"
+            p.cePovrsina.EditValue = 30D
+            p.cboObrJed.EditValue = "1"
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(p.btnPrintaj)))
+            Klik(p.btnIzlaz)
+            p.Close()
+            p = Otvori(Of PoslovniProstoriForm)(f, f.rpREAL, f.realPoslovni)
+            Assert.Equal({"Ured prizemlje", "Ured sprat"}, Kolona(p.GView, p.col_NAZIVPROSTORA).OrderBy(Function(x) x))
+            Dim i = Kolona(p.GView, p.col_BROJ).IndexOf("101")
+            Assert.Equal(45.5D, CDec(p.GView.GetRowCellValue(i, p.col_POVRSINA)))
+            Assert.Equal("1", Convert.ToString(p.GView.GetRowCellValue(i, p.col_ObrJed)))
+            p.Close()
         End Using
     End Sub
 
