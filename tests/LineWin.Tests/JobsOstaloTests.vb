@@ -305,4 +305,26 @@ Public Class JobsOstaloTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub HotelTipoviIKategorijeSobaSaveEachTheirOwnListAndWarnOfAnEmptyName()
+        Using f = Glavna()
+            Hotel(f)
+            For Each par In {({"hotTipoviSoba", "DBL", "Dvokrevetna", "SGL", "Jednokrevetna"}), ({"hotKategorijeSoba", "LUX", "Lux", "STD", "Standard"})}
+                Dim komanda = If(par(0) = "hotTipoviSoba", f.hotTipoviSoba, f.hotKategorijeSoba)
+                Dim s = Otvori(Of SobeTipoviForm)(f, f.rpHOTEL, komanda)
+                For i = 1 To 3 Step 2
+                    s.txtID.Text = par(i)
+                    s.txtNaziv.Text = par(i + 1)
+                    Klik(s.btnSnimi)
+                Next
+                s.txtID.Text = "X"
+                Assert.Equal(1, ZatvoriPoruke(Sub() Klik(s.btnSnimi)))
+                s.Close()
+                s = Otvori(Of SobeTipoviForm)(f, f.rpHOTEL, komanda)
+                Assert.Equal({par(2), par(4)}.OrderBy(Function(x) x), Enumerable.Range(0, s.GView.RowCount).Select(Function(r) CStr(s.GView.GetDataRow(r)(1))).OrderBy(Function(x) x))
+                s.Close()
+            Next
+        End Using
+    End Sub
+
 End Class
