@@ -327,4 +327,25 @@ Public Class JobsOstaloTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub RealVrsteDjelatnostiIIzvedbeSaveEachTheirOwnList()
+        Using f = Glavna()
+            For Each par In {({"realVrsteDjelatnosti", "Ugostiteljstvo", "Trgovina"}), ({"realVrsteIzvedbe", "Roh-bau", "Kljuc u ruke"})}
+                Dim komanda = If(par(0) = "realVrsteDjelatnosti", f.realVrsteDjelatnosti, f.realVrsteIzvedbe)
+                Dim v = Otvori(Of VrstaDjelatnostiForm)(f, f.rpREAL, komanda)
+                Assert.False(v.Snimi())
+                For Each naziv In {par(1), par(2)}
+                    Klik(v.btnNovi)
+                    CType(v.GCUredi.DataSource, DataTable).Rows(0)(1) = naziv
+                    Klik(v.btnSnimi)
+                Next
+                v.Close()
+                v = Otvori(Of VrstaDjelatnostiForm)(f, f.rpREAL, komanda)
+                Assert.Equal({par(1), par(2)}.OrderBy(Function(x) x), Enumerable.Range(0, v.GVLista.RowCount).Select(Function(r) CStr(v.GVLista.GetDataRow(r)(1))).OrderBy(Function(x) x))
+                Assert.Equal(2, Enumerable.Range(0, v.GVLista.RowCount).Select(Function(r) CInt(v.GVLista.GetDataRow(r)(0))).Distinct().Count())
+                v.Close()
+            Next
+        End Using
+    End Sub
+
 End Class
