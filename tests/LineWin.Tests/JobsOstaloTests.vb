@@ -348,4 +348,24 @@ Public Class JobsOstaloTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub RealIndividualnaPotrosnjaOpensEachKindOfConsumptionWithItsOwnReadings()
+        Using f = Glavna()
+            RealObjekat(f, "1", "Poslovni centar")
+            Dim stavke = {Tuple.Create(f.realIPStruja, IndividualnaPotrosnjaForm.TipPotrosnje.Struja, "VT1 "), Tuple.Create(f.realIPVoda, IndividualnaPotrosnjaForm.TipPotrosnje.Voda, " m3"),
+                          Tuple.Create(f.realIPPlin, IndividualnaPotrosnjaForm.TipPotrosnje.Plin, " m3"), Tuple.Create(f.realIPToplaVoda, IndividualnaPotrosnjaForm.TipPotrosnje.ToplaVoda, " m3"),
+                          Tuple.Create(f.realIPGrijanje, IndividualnaPotrosnjaForm.TipPotrosnje.Grijanje, " kW"), Tuple.Create(f.realIPHladjenje, IndividualnaPotrosnjaForm.TipPotrosnje.Hladjenje, " kW"),
+                          Tuple.Create(f.realIPLozUlje, IndividualnaPotrosnjaForm.TipPotrosnje.LozUlje, " lit"), Tuple.Create(f.realIPPromet, IndividualnaPotrosnjaForm.TipPotrosnje.Promet, ""),
+                          Tuple.Create(f.realIPGodisnji, IndividualnaPotrosnjaForm.TipPotrosnje.Godisnji, "")}
+            For Each s In stavke
+                Dim ip = Otvori(Of IndividualnaPotrosnjaForm)(f, f.rpREAL, s.Item1)
+                Assert.Equal(s.Item2, ip.MyTipPotrosnje)
+                Assert.Contains(s.Item3, ip.col_Stanje.Caption)
+                Assert.Equal(s.Item3 = "VT1 " OrElse s.Item3 = "", ip.col_Stanje2.Visible)
+                Assert.Equal(1, ip.GVObjekti.RowCount)
+                ip.Close()
+            Next
+        End Using
+    End Sub
+
 End Class
