@@ -110,6 +110,10 @@ Public Class Store
         If porodica = "StalnaSredstva" Then porodica = "Stalna"
         If op.Name = "PopulateGridZag" OrElse op.Name = "SnimiObracun" Then porodica = "ObracunPlata"
         If IstaPorodica.ContainsKey(porodica) Then porodica = IstaPorodica(porodica)
+        ' The real-estate objects and the hotel's properties share their operations' names: kept apart.
+        If op.Contract = "ICloudReal" AndAlso porodica = "Objekti" Then porodica = "RealObjekti"
+        ' A read of a family's zipped bytes (Materijal_PopulateGrid_Byte) reads the family (Materijal).
+        If porodica.EndsWith("_Byte", StringComparison.OrdinalIgnoreCase) Then porodica = porodica.Substring(0, porodica.Length - 5)
         Dim firma = ulaz.Where(Function(p) p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) >= 0 AndAlso TypeOf p.Value Is String).Select(Function(p) CStr(p.Value)).FirstOrDefault()
         If firma Is Nothing Then firma = ""
         ' The ledger's lines (CloudGK): SnimiStavku keeps them and PopulateGrid reads the same family.
@@ -138,13 +142,22 @@ Public Class Store
             Dim id As Object = Nothing
             Dim podaci = ulaz.Values.Where(Function(v) TypeOf v Is DataSet OrElse TypeOf v Is DataTable).ToList()
             If vrsta = VrstaOperacije.Snimanje AndAlso podaci.Count = 0 Then
-                ' A save of plain values keeps them as one row; flags such as isNew are not data.
+                ' A save of plain values (and dates) keeps them as one row; flags such as isNew are not data.
                 Dim red As New DataTable(porodica)
-                For Each p In skalari.Where(Function(x) Not TypeOf x.Value Is Boolean)
+                For Each p In ulaz.Where(Function(x) skalari.Contains(x) OrElse (TypeOf x.Value Is Date AndAlso Not povratni.Contains(x.Key))).Where(Function(x) Not TypeOf x.Value Is Boolean)
                     red.Columns.Add(p.Key, p.Value.GetType())
                 Next
+                Dim vrijednosti = red.Columns.Cast(Of DataColumn)().Select(Function(c) ulaz(c.ColumnName)).ToArray()
+                ' A family whose table the seed names keeps the values in that table's columns, in the order sent.
+                Dim sema = Kept(firma, porodica, False)
+                If sema IsNot Nothing AndAlso sema.Tables.Count > 0 AndAlso red.Columns.Count > 0 AndAlso sema.Tables(0).Columns.Count >= red.Columns.Count Then
+                    red.TableName = sema.Tables(0).TableName
+                    For i = 0 To red.Columns.Count - 1
+                        red.Columns(i).ColumnName = sema.Tables(0).Columns(i).ColumnName
+                    Next
+                End If
                 If red.Columns.Count > 0 Then
-                    red.Rows.Add(red.Columns.Cast(Of DataColumn)().Select(Function(c) ulaz(c.ColumnName)).ToArray())
+                    red.Rows.Add(vrijednosti)
                     podaci.Add(red)
                 End If
                 ' A save of one data-contract object (e.g. Snimi_MojaFirma's classMojaFirma) keeps its simple properties
