@@ -11,6 +11,10 @@ Public Module Prijava
     ''' <summary>Picks the demo company and signs in its administrator, unless a user is signed in already.</summary>
     Public Sub Prijavi()
         gFirmaGUID = DemoFirma
+        ' Signed in, the program is online (modConstants' start values); a main window of an earlier test whose
+        ' online check ran after its server stopped has left it offline.
+        gOnlineOffLine = 1
+        gOnlineOfflineClient = 1
         If Not String.IsNullOrEmpty(GetUser.UserID) Then Exit Sub
         Dim server = StandInServer()
         Try
