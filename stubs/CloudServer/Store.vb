@@ -118,7 +118,8 @@ Public Class Store
                 For Each p In ulaz.Where(Function(x) skalari.Contains(x) OrElse (TypeOf x.Value Is Date AndAlso Not povratni.Contains(x.Key))).Where(Function(x) Not TypeOf x.Value Is Boolean)
                     red.Columns.Add(p.Key, p.Value.GetType())
                 Next
-                Dim vrijednosti = red.Columns.Cast(Of DataColumn)().Select(Function(c) ulaz(c.ColumnName)).ToArray()
+                ' A date left empty comes as the least date: kept as no value.
+                Dim vrijednosti = red.Columns.Cast(Of DataColumn)().Select(Function(c) If(Date.MinValue.Equals(ulaz(c.ColumnName)), DBNull.Value, ulaz(c.ColumnName))).ToArray()
                 ' A family whose table the seed names keeps the values in that table's columns, in the order sent.
                 Dim sema = Kept(firma, porodica, False)
                 If sema IsNot Nothing AndAlso sema.Tables.Count > 0 AndAlso red.Columns.Count > 0 AndAlso sema.Tables(0).Columns.Count >= red.Columns.Count Then

@@ -60,6 +60,13 @@ Public Class JobsOstaloTests
         Return f
     End Function
 
+    ''' <summary>A click on a row of the grid's list, as a person makes it.</summary>
+    Private Shared Sub KlikniRed(ByVal g As DevExpress.XtraGrid.GridControl, ByVal red As Integer)
+        Dim lista = g.Controls.OfType(Of DataGridView)().First()
+        Dim e As New DataGridViewCellMouseEventArgs(0, red, 5, 5, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(lista, New Object() {e})
+    End Sub
+
     Private Shared Function Kolona(ByVal g As DevExpress.XtraGrid.Views.Grid.GridView, ByVal kol As DevExpress.XtraGrid.Columns.GridColumn) As List(Of String)
         Return Enumerable.Range(0, g.RowCount).Select(Function(i) Convert.ToString(g.GetRowCellValue(i, kol))).ToList()
     End Function
@@ -365,6 +372,36 @@ Public Class JobsOstaloTests
                 Assert.Equal(1, ip.GVObjekti.RowCount)
                 ip.Close()
             Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub HotelSefTakesTwoDepositsGivesOneBackAndWarnsOfAMissingGuest()
+        Using f = Glavna()
+            Hotel(f)
+            Dim s = Otvori(Of SafeForm)(f, f.rpHOTEL, f.hotSafe)
+            For Each par In {({"Gost 101", "Pasos i sat"}), ({"Gost 205", "Novcanik"})}
+                Klik(s.btnNovi)
+                s.txtPartner.Text = par(0)
+                s.txtOpisIn.Text = par(1)
+                Klik(s.btnSnimi)
+            Next
+            Klik(s.btnNovi)
+            s.txtOpisIn.Text = "Laptop"
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(s.btnSnimi)))
+            Dim redovi = Function() Enumerable.Range(0, s.GView.RowCount).Select(Function(r) s.GView.GetDataRow(r)).ToList()
+            Assert.Equal({"Gost 101", "Gost 205"}, redovi().Select(Function(r) CStr(r("PartnerID"))).OrderBy(Function(x) x))
+            KlikniRed(s.GControl, redovi().FindIndex(Function(r) CStr(r("PartnerID")) = "Gost 101"))
+            s.txtOpisOut.Text = "vraceno gostu"
+            Klik(s.btnSnimi)
+            s.Close()
+            s = Otvori(Of SafeForm)(f, f.rpHOTEL, f.hotSafe)
+            Dim vracen = redovi().Single(Function(r) CStr(r("PartnerID")) = "Gost 101")
+            Assert.Equal("vraceno gostu", vracen("OpisOut"))
+            Assert.Equal(Today, CDate(vracen("DatumOut")).Date)
+            Assert.Equal("Pasos i sat", vracen("OpisIn"))
+            Assert.Equal(2, s.GView.RowCount)
+            s.Close()
         End Using
     End Sub
 
