@@ -13,9 +13,7 @@ Public Class JobsOstaloTests
 
     Public Sub New()
         ' The code lists' local copies in a folder of these tests' own (the tests of other parts keep theirs).
-        Dim dokumenti = Path.Combine(Path.GetTempPath(), "JobsOstaloDocs")
-        If Directory.Exists(dokumenti) Then Directory.Delete(dokumenti, True)
-        gMyDocFolder = dokumenti & "\"
+        gMyDocFolder = Dokumenti.Value & "\"
         Prijavi()
         server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, Skladista(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
         server.Start()
@@ -34,15 +32,26 @@ Public Class JobsOstaloTests
         Return folder
     End Function
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        ' The main window's code-list loads on worker threads get their answers before the server stops.
+    ''' <summary>The folder, emptied once per run (its files are read by the main window's loads on worker threads).</summary>
+    Private Shared ReadOnly Dokumenti As New Lazy(Of String)(Function()
+                                                                 Dim d = Path.Combine(Path.GetTempPath(), "JobsOstaloDocs")
+                                                                 If Directory.Exists(d) Then Directory.Delete(d, True)
+                                                                 Return d
+                                                             End Function)
+
+    ''' <summary>Lets the main window's code-list loads on worker threads (queued after its service checks) finish.</summary>
+    Private Shared Sub SacekajUcitavanja()
         Dim najvise, io, slobodno As Integer
         Threading.ThreadPool.GetMaxThreads(najvise, io)
-        Dim zauzeto = Function()
-                          Threading.ThreadPool.GetAvailableThreads(slobodno, io)
-                          Return najvise - slobodno
-                      End Function
-        SacekajDok(Function() zauzeto() <= 1)
+        Sacekaj(5)
+        SacekajDok(Function()
+                       Threading.ThreadPool.GetAvailableThreads(slobodno, io)
+                       Return najvise - slobodno <= 1
+                   End Function)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        SacekajUcitavanja()
         server.Stop()
     End Sub
 
@@ -57,6 +66,7 @@ Public Class JobsOstaloTests
         ZatvoriPoruke(Sub() f.Show())
         GL_HOTEL = 1 : GL_REAL = 1 : GL_BUILD = 1 : GL_SERVISI = 1
         f.DefinicijaPravaPoLicenci()
+        SacekajUcitavanja()
         Return f
     End Function
 
