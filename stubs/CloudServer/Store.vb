@@ -149,9 +149,11 @@ Public Class Store
                 Next
                 ' A date left empty comes as the least date: kept as no value.
                 Dim vrijednosti = red.Columns.Cast(Of DataColumn)().Select(Function(c) If(Date.MinValue.Equals(ulaz(c.ColumnName)), DBNull.Value, ulaz(c.ColumnName))).ToArray()
-                ' A family whose table the seed names keeps the values in that table's columns, in the order sent.
+                ' A family whose table the seed names keeps the values in that table's columns, in the order sent,
+                ' when each value fits its column (another contract's operation of the same family name sends others).
                 Dim sema = Kept(firma, porodica, False)
-                If sema IsNot Nothing AndAlso sema.Tables.Count > 0 AndAlso red.Columns.Count > 0 AndAlso sema.Tables(0).Columns.Count >= red.Columns.Count Then
+                If sema IsNot Nothing AndAlso sema.Tables.Count > 0 AndAlso red.Columns.Count > 0 AndAlso sema.Tables(0).Columns.Count >= red.Columns.Count AndAlso
+                   Enumerable.Range(0, red.Columns.Count).All(Function(i) Pristaje(vrijednosti(i), sema.Tables(0).Columns(i).DataType)) Then
                     red.TableName = sema.Tables(0).TableName
                     For i = 0 To red.Columns.Count - 1
                         red.Columns(i).ColumnName = sema.Tables(0).Columns(i).ColumnName
@@ -315,6 +317,16 @@ Public Class Store
         Dim odgovor As New DataSet("Izvjestaji1")
         odgovor.Tables.Add(t)
         Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
+    End Function
+
+    Private Shared Function Pristaje(v As Object, t As Type) As Boolean
+        If v Is Nothing OrElse IsDBNull(v) OrElse t Is GetType(String) Then Return True
+        Try
+            Convert.ChangeType(v, t, Globalization.CultureInfo.InvariantCulture)
+            Return True
+        Catch ex As Exception
+            Return False
+        End Try
     End Function
 
     Private Shared Function Kljuc(ds As DataSet, poKljucu As Boolean) As String
