@@ -165,6 +165,8 @@ Public Class Store
                 ' as the family's one row, in place of the row kept before.
                 For Each o In ulaz.Values.Where(Function(v) v IsNot Nothing AndAlso v.GetType().GetCustomAttribute(Of Runtime.Serialization.DataContractAttribute)() IsNot Nothing)
                     Dim svojstva = o.GetType().GetProperties().Where(Function(p) p.CanRead AndAlso p.GetIndexParameters().Length = 0 AndAlso (p.PropertyType.IsPrimitive OrElse {GetType(String), GetType(Decimal), GetType(Date)}.Contains(p.PropertyType))).ToList()
+                    ' A request body (Budzet_Snimi's) has fields only, given above as the operation's own values.
+                    If svojstva.Count = 0 Then Continue For
                     Dim t As New DataTable(porodica)
                     For Each p In svojstva
                         t.Columns.Add(p.Name, p.PropertyType)
