@@ -1,18 +1,30 @@
 #!/usr/bin/env bash
 # Builds the program, the stand-ins and the tests, then runs the tests under Mono (Xvfb for forms).
+# Each test class runs in a process of its own: the program keeps its state (sign-in, online flags, code-list
+# caches, background refreshes of a shown main window) in shared fields, which one class must not hand to the next.
+# Arguments (e.g. -class LineWin.Tests.X) run only what they name, in one process.
 set -euo pipefail
 cd "$(dirname "$0")/.."
 export MONO_IOMAP=all
 dotnet build tests/LineWin.Tests/LineWin.Tests.vbproj -nologo -v q -clp:NoSummary
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
-out=tests/LineWin.Tests/bin/Debug/results.xml
-set +e
-xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/LineWin.Tests/bin/Debug/LineWin.Tests.dll -noshadow -xml "$out" "$@"
-rc=$?
-set -e
+dll=tests/LineWin.Tests/bin/Debug/LineWin.Tests.dll
+out=tests/LineWin.Tests/bin/Debug/results
+rm -rf "$out" && mkdir -p "$out"
+rc=0
+if [ $# -gt 0 ]; then
+  xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$dll" -noshadow -xml "$out/all.xml" "$@" || rc=$?
+else
+  for c in $(grep -ho '^Public Class [A-Za-z0-9]*Tests\b' tests/LineWin.Tests/*.vb | awk '{print $3}' | sort); do
+    xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$dll" -noshadow -xml "$out/$c.xml" -class "LineWin.Tests.$c" || rc=$?
+  done
+fi
 python3 - "$out" <<'PY' || true
-import sys, xml.etree.ElementTree as ET
-a = ET.parse(sys.argv[1]).getroot().find('assembly')
-print(f"{int(a.get('passed'))} passed, {int(a.get('failed')) + int(a.get('errors', 0))} failed, {int(a.get('skipped'))} skipped")
+import sys, glob, xml.etree.ElementTree as ET
+p = f = s = 0
+for x in glob.glob(sys.argv[1] + '/*.xml'):
+    a = ET.parse(x).getroot().find('assembly')
+    p += int(a.get('passed')); f += int(a.get('failed')) + int(a.get('errors', 0)); s += int(a.get('skipped'))
+print(f"{p} passed, {f} failed, {s} skipped")
 PY
 exit $rc
