@@ -36,7 +36,7 @@ Public Class JobsVPProTests
         Dim sklad As New Text.StringBuilder("<Sklad>")
         Dim prava As New Text.StringBuilder("<SkladUserRights>")
         For Each s In {({"1", "Veleprodaja centar", "1", "true"}), ({"2", "Prodavnica 1", "2", "true"}), ({"3", "Pogon proizvodnje", "3", "true"}), ({"4", "Veleprodaja stara", "1", "false"})}
-            sklad.AppendFormat("<tblSklad><SKL_ID>{0}</SKL_ID><SKL_NAZIV>{1}</SKL_NAZIV><SKL_VRSTA_SKLADISTA>{2}</SKL_VRSTA_SKLADISTA><SKL_AKTIVNO>{3}</SKL_AKTIVNO></tblSklad>", s(0), s(1), s(2), s(3))
+            sklad.AppendFormat("<tblSklad><SKL_ID>{0}</SKL_ID><SKL_NAZIV>{1}</SKL_NAZIV><SKL_VRSTA_SKLADISTA>{2}</SKL_VRSTA_SKLADISTA><SKL_AKTIVNO>{3}</SKL_AKTIVNO><SKH_OBRJED></SKH_OBRJED></tblSklad>", s(0), s(1), s(2), s(3))
             prava.AppendFormat("<tblSkladUserRights><SUR_ID>{0}</SUR_ID><SUR_USERID>{1}</SUR_USERID><SUR_SKLADISTE>{0}</SUR_SKLADISTE><SUR_VRSTAPRAVA>3</SUR_VRSTAPRAVA></tblSkladUserRights>", s(0), GetUser.UserID)
         Next
         ' The prices of the articles in the warehouses, which the calculations leave there.
