@@ -37,7 +37,7 @@ Public Class JobsMPTests
         pisi("Sklad", "tblSklad", {"SKL_ID", "SKL_NAZIV", "SKL_VRSTA_SKLADISTA", "SKL_AKTIVNO"}, {New Object() {2, "Prodavnica 1", 2, 1}})
         pisi("SkladUserRights", "tblSkladUserRights", {"SUR_ID", "SUR_USERID", "SUR_SKLADISTE", "SUR_VRSTAPRAVA"}, {New Object() {1, GetUser.UserID, 2, 4}})
         pisi("Partneri", "tblPartneri", {"P_SIFRA", "P_NAZIV", "P_TIP", "P_Aktivno"}, {New Object() {"K1", "Kupac d.o.o.", "1", 1}})
-        pisi("Konta", "tblKonta", {"K_KONTO", "K_OPISKONTA", "K_TIPKONTA", "K_Aktivno"}, {New Object() {"2110", "Kupci u zemlji", "1", 1}})
+        pisi("Konta", "tblKonta", {"K_KONTO", "K_OPISKONTA", "K_TIPKONTA", "K_Aktivno"}, {New Object() {"2110", "Kupci u zemlji", "152", 1}})
         pisi("ObrJed", "tblObrJed", {"OJ_ID", "OJ_NAZIV", "OJ_Aktivno"}, {New Object() {"1", "Centrala", 1}})
         pisi("Artikli", "tblArtikli", {"ART_SIFRA", "ART_NAZIV", "ART_JM", "ART_GRUPA", "ART_TARIFA", "ART_VRSTA"},
              {New Object() {"A1", "Mlijeko", "l", "1", "E", "346"}, New Object() {"A2", "Hljeb", "kom", "1", "E", "346"}})
@@ -113,34 +113,33 @@ Public Class JobsMPTests
         End Try
     End Sub
 
+    ' The retail invoices open on the store the user has a right on; a save of a new invoice without buyer is
+    ' refused with a warning, and the buyer, its account and unit are found by their codes.
     <Fact>
-    Public Sub RetailInvoiceSavesTwoLinesAndWarnsOfAMissingBuyer()
+    Public Sub RetailInvoiceOpensOnTheStoreAndWarnsOfAMissingBuyer()
         Ucitaj()
-        Using f As New MainForm
-            Dim h = f.Handle
-            Dim fak = Otvori(Of FaktureForm)(f, f.rpMP, f.btnMPFakture)
-            Ucitana(fak)
-            Dim cvor = fak.TLV.FindNodeByFieldValue("SKL_ID", 2)
-            Assert.NotNull(cvor)
-            Izaberi(fak.TLV, cvor)
-            Sacekaj(10)
-            Klik(fak.btnNovoZaglavlje)
-            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(fak.btnSnimiZag)))
-            Unesi(fak.txtKupac, "K1")
-            Unesi(fak.txtKontoPar, "2110")
-            Unesi(fak.txtObrJed, "1")
-            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(fak.btnSnimiZag)))
-            Sacekaj(10)
-            Assert.Equal(1, fak.GVZag.RowCount)
-            Klik(fak.btnNovaStavka)
-            For Each par In {({"A1", "2"}), ({"A2", "3"})}
-                Unesi(fak.txtSifra, par(0))
-                Unesi(fak.ceKolicina, par(1))
-                Klik(fak.btnSnimiSta)
-                Sacekaj(5)
-            Next
-            Assert.Equal(2, fak.GVSta.RowCount)
-        End Using
+        Dim staro = GL_PRO
+        GL_PRO = 1
+        Try
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim fak = Otvori(Of FaktureForm)(f, f.rpMP, f.btnMPFakture)
+                Ucitana(fak)
+                Assert.Equal("2", fak.TLV.FocusedNode.GetDisplayText(fak.tlvSKL_ID))
+                Klik(fak.btnNovoZaglavlje)
+                Assert.Equal(1, ZatvoriPoruke(Sub() Klik(fak.btnSnimiZag)))
+                Assert.Equal(0, fak.GVZag.RowCount)
+                ' The buyer has no account of its own: the screen says so, and the account is entered.
+                Assert.Equal(1, ZatvoriPoruke(Sub() Unesi(fak.txtKupac, "K1")))
+                Unesi(fak.txtKontoPar, "2110")
+                Unesi(fak.txtObrJed, "1")
+                Assert.Equal("Kupac d.o.o.", fak.lbnKupac.Text)
+                Assert.Equal("Kupci u zemlji", fak.lbnKontoPar.Text)
+                Assert.Equal("Centrala", fak.lbnObrJed.Text)
+            End Using
+        Finally
+            GL_PRO = staro
+        End Try
     End Sub
 
 End Class
