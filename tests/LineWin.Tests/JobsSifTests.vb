@@ -16,8 +16,14 @@ Public Class JobsSifTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        ' The main window's online check runs on a timer of its own until the program stops it (as a company change does).
+        For Each f In glavne
+            CType(GetType(MainForm).GetField("cOnLineOffLine", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), classOnlineChack)?.ZaustaviTajmer()
+        Next
         server.Stop()
     End Sub
+
+    Private ReadOnly glavne As New List(Of MainForm)
 
     <Fact>
     Public Sub KontniPlanSavesTwoAccountsAndWarnsOfAnEmptyCode()
@@ -58,11 +64,14 @@ Public Class JobsSifTests
     ''' The main window as the program starts it for the signed-in user (the sign-in window keeps the company,
     ''' the code lists load); a screen it opens loads only once it is shown.
     ''' </summary>
-    Private Shared Function Glavna() As MainForm
+    Private Function Glavna() As MainForm
         gAutoLoginKorisnik = "admin"
         gAutoLoginPassword = "admin123"
         Dim f As New MainForm
+        glavne.Add(f)
         ZatvoriPoruke(Sub() f.Show())
+        ' The start's service test answers on the window's thread and queues the code lists' refresh; let it end first.
+        Sacekaj(10)
         Return f
     End Function
 
