@@ -20,7 +20,7 @@ Public Class Store
     ' Families whose save and read the contracts name apart (Snimi_Artikal and Refresh_Artikli, Snimi_VrstaNaloga and
     ' Refresh_VrsteNaloga, Snimi_Politike and DownloadPolitike): one kept family.
     Private Shared ReadOnly IstaPorodica As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase) From {
-        {"Artikal", "Artikli"}, {"GridNormativiZag", "ZagNormativi"}, {"GridNormativiSta", "StaNormativi"}, {"Cijena", "SkladCijene_Stream"},
+        {"Artikal", "Artikli"}, {"GridNormativiZag", "ZagNormativi"}, {"GridNormativiSta", "StaNormativi"}, {"Cijena", "SkladCijene_Stream"}, {"StalnaSredstva", "Stalna"},
         {"VrstaNaloga", "VrsteNaloga"}, {"Drzava", "Drzave"}, {"NacinPlacanja", "NaciniPlacanja"}, {"ArtikliGrupe", "GrupeArtikala"},
         {"Politike", "DownloadPolitike"}, {"Politike_New_DT", "DownloadPolitike"}, {"GrupuKarticu", "GrupeKartica"}}
 
@@ -106,8 +106,7 @@ Public Class Store
         End If
         Dim porodica As String = Nothing
         Dim vrsta = Razlozi(op.Name, porodica)
-        ' Families the program reads under another name than it saves them.
-        If porodica = "StalnaSredstva" Then porodica = "Stalna"
+        ' The payroll headers are saved and read by operations that name no family of their own.
         If op.Name = "PopulateGridZag" OrElse op.Name = "SnimiObracun" Then porodica = "ObracunPlata"
         If IstaPorodica.ContainsKey(porodica) Then porodica = IstaPorodica(porodica)
         ' The real-estate objects and the hotel's properties share their operations' names: kept apart.
