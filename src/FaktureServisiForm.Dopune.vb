@@ -105,6 +105,50 @@ Partial Public Class FaktureServisiForm
     Private Sub rgVrstaFakture_SelectedIndexChanged(sender As Object, e As EventArgs) Handles rgVrstaFakture.SelectedIndexChanged
         LookUFakture.Enabled = (rgVrstaFakture.SelectedIndex = 0)
     End Sub
+    ''' <summary>
+    ''' The wizard's second step: the chosen documents (GView) go to the service this sender opened the
+    ''' screen for (the routines of this screen); on success the calling screen refreshes and the wizard closes.
+    ''' A sender with no routine here ("Fakture", "FakturaPrijenosnice") does nothing.
+    ''' </summary>
+    Private Function IzvrsiServis() As Boolean
+        Select Case myPosiljalac
+            Case "PromjenaPartnera"
+                Return PromjeniPartnera()
+            Case "ViseFaktura"
+                Return KopirajViseFakturaOdjednom()
+            Case "Kalkulacija"
+                Return NapraviStavkeKalkulacije()
+            Case "FakturaServisni", "FakturaRN", "FakturaVozila"
+                Return NapraviFakturuOdRNVozila(myID)
+        End Select
+        Return False
+    End Function
+
+    ''' <summary>Step 0 (the documents) leads to step 1 (the options in GroupPanel); on step 1 the service runs, as NarudzbeDobavWizardStaForm's Next.</summary>
+    Private Sub btnNext_Click(sender As Object, e As EventArgs) Handles btnNext.Click
+        If myStep = 0 Then
+            If GView.SelectedRowsCount = 0 Then
+                WarningMessage(LR(175) & vbCrLf & LR(1040))
+                Exit Sub
+            End If
+            GroupPanel.Visible = True
+            GroupPanel.BringToFront()
+            myStep = 1
+            btnPrev.Enabled = True
+            btnNext.Text = LR(162, 0)
+        ElseIf IzvrsiServis() Then
+            PorukaKraja(Nothing, String.Empty)
+            Me.Close()
+        End If
+    End Sub
+
+    ''' <summary>Back from the options to the documents.</summary>
+    Private Sub btnPrev_Click(sender As Object, e As EventArgs) Handles btnPrev.Click
+        GroupPanel.Visible = False
+        myStep = 0
+        btnPrev.Enabled = False
+        btnNext.Text = LR(357, 0)
+    End Sub
 #End Region
 
 End Class

@@ -133,4 +133,41 @@ Partial Public Class GKImportIzvoda
         Pridruzivanje()
     End Sub
 
+    ''' <summary>
+    ''' Posts the read statement as a journal entry on the server (CloudGK ImportIzvoda_KnjizenjeServisom):
+    ''' the kind of entry and the bank account of the header rule that matched it (IDPrivilaKnjizenja;
+    ''' the rule's Partner is the kind, shown in lblPrijedlogVN), the statement's date, number and totals,
+    ''' one line per item or in sum as rgPromet says (0 "zbir"), and its lines with the accounts and
+    ''' partners given. The server's answer, if any, is shown.
+    ''' </summary>
+    Private Sub btnKreirajNalog_Click(sender As Object, e As EventArgs) Handles btnKreirajNalog.Click
+        Dim dv As DataView = TryCast(GCC.DataSource, DataView)
+        If dv Is Nothing OrElse pravilaDT Is Nothing OrElse IDPrivilaKnjizenja = -1 Then
+            WarningMessage(LR(175, -1))
+            Exit Sub
+        End If
+        Dim pravilo As DataRow = pravilaDT.Rows.Find(IDPrivilaKnjizenja)
+        Dim odgovor As String = String.Empty
+        Dim client As New CloudGK.CloudGKClient
+        client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        client.ClientCredentials.UserName.Password = gAutoLoginPassword
+        client.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudGK"))
+        SetHourGlass(True)
+        Try
+            odgovor = client.ImportIzvoda_KnjizenjeServisom(gFirmaGUID, NullToPrazno(pravilo("Partner")), NullToPrazno(pravilo("Konto")), CDate(deDatumNaloga.EditValue), txtBrojIzvoda.Text,
+                                                            CDec(lbnUKorist.Text), CDec(lbnNaTeret.Text), True, rgPromet.SelectedIndex = 0, dv.Table)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("GKImportIzvoda-btnKreirajNalog", ex.ToString)
+        End Try
+        SetHourGlass(False)
+        If Not String.IsNullOrWhiteSpace(odgovor) Then MyNotePad(odgovor) Else Sviraj("SNIMI")
+    End Sub
+
+    ''' <summary>An account or partner given by hand marks its line 2, which Load shades apart from the lines a learned rule filled (1).</summary>
+    Private Sub gView_CellValueChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles gView.CellValueChanged
+        If e.Column Is colKonto OrElse e.Column Is colPartner Then gView.SetRowCellValue(e.RowHandle, colNauceno, "2")
+    End Sub
+
 End Class

@@ -198,4 +198,11 @@ Partial Public Class MojaFirmaForm
         SnimiSliku(False)
     End Sub
 
+    ''' <summary>The Manager button opens the admin manager, as the main window's Osnovni - Admin Manager does.</summary>
+    Private Sub bntManager_Click(sender As Object, e As EventArgs) Handles bntManager.Click
+        Dim f As New AdminManagerForm
+        f.MdiParent = Me.MdiParent
+        f.Show()
+    End Sub
+
 End Class

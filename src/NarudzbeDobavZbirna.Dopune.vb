@@ -46,6 +46,62 @@ Partial Public Class NarudzbeDobavZbirna
         comboOpcije.SelectedIndex = -1
         isLoading = False
     End Sub
+    ''' <summary>
+    ''' A line already ordered from a supplier (the ordered grid) opens in the ordering panel for a change
+    ''' of its quantity and price: btnSnimiCjen then saves it as an edit (isNew False).
+    ''' </summary>
+    Private Sub IzmjeniNaruceno()
+        If isArhivska OrElse gvNaruceno.FocusedRowHandle < 0 Then Exit Sub
+        Dim red As DataRow = gvNaruceno.GetDataRow(gvNaruceno.FocusedRowHandle)
+        If red Is Nothing Then Exit Sub
+        isNew = False
+        UpisivanjeCijene_I_Kolicine(CStr(GVSta.GetFocusedRowCellValue(colNAS_SIFRA)), CStr(red("NASX_DOBAV")), CDec(red("NASX_NC")), CDec(red("NASX_KOLICINA")), False)
+    End Sub
+
+    Private Sub GCNaruceno_DoubleClick(sender As Object, e As EventArgs) Handles GCNaruceno.DoubleClick
+        If FaktureForm.KliknutRed(gvNaruceno, GCNaruceno) Then IzmjeniNaruceno()
+    End Sub
+
+    Private Sub gvNaruceno_KeyDown(sender As Object, e As KeyEventArgs) Handles gvNaruceno.KeyDown
+        If e.KeyCode = Keys.Enter Then IzmjeniNaruceno()
+    End Sub
+
+    ''' <summary>How much of the focused ordered line each shop gets (NarudzbeDobavZbirnaNarKol).</summary>
+    Private Sub cm2_PregledNarucenogPoProdavnici_Click(sender As Object, e As EventArgs) Handles cm2_PregledNarucenogPoProdavnici.Click
+        If gvNaruceno.FocusedRowHandle < 0 Then Exit Sub
+        Using f As New NarudzbeDobavZbirnaNarKol With {.myNasID = CInt(gvNaruceno.GetFocusedRowCellValue(colNAS_ID2)), .myDobav = CStr(gvNaruceno.GetFocusedRowCellValue(colNASX_DOBAV))}
+            f.ShowDialog(Me)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Rejects what is left of the focused article, as the details dialog's Odbij does: the backlog
+    ''' becomes rejected.
+    ''' </summary>
+    Private Sub cm3_OdbijSveKolicine_Click(sender As Object, e As EventArgs) Handles cm3_OdbijSveKolicine.Click
+        If isArhivska OrElse GVSta.FocusedRowHandle < 0 Then Exit Sub
+        Dim r As DataRow = GVSta.GetDataRow(GVSta.FocusedRowHandle)
+        ShowYesNo(r("NAS_SIFRA") & " - " & r("ART_NAZIV"), "?", "", True)
+        If gYesNo <> 1 Then Exit Sub
+        Dim ws As New CloudRMServisi4.CloudRMServisi4Client
+        ws.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        ws.ClientCredentials.UserName.Password = gAutoLoginPassword
+        ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRMServisi4"))
+        Try
+            If Not ws.ZbirneNar_OdbijSvuKolicinuJedneStavke(gFirmaGUID, myID, CInt(r("NAS_ID")), CStr(r("NAS_SIFRA"))) Then Exit Sub
+            ws.Close()
+        Catch ex As Exception
+            ws.Abort()
+            GlobalServiceMessage("NarudzbeDobavZbirna-cm3_OdbijSveKolicine", ex.ToString)
+            Exit Sub
+        End Try
+        DetaljiNarudzbeCallback(NullToNula(r("NAS_PRENOS")), NullToNula(r("NAS_ODBIJENO")) + NullToNula(r("NAS_ZAOSTATAK")), 0D, CInt(r("NAS_ID")))
+    End Sub
+
+    ''' <summary>Closes the central-warehouse panel, as btnOtkazCjen closes the ordering panel.</summary>
+    Private Sub btnOtkazSkladista_Click(sender As Object, e As EventArgs) Handles btnOtkazSkladista.Click
+        gcOdredivanjeSkladistaCijena.Visible = False
+    End Sub
 #End Region
 
 End Class

@@ -248,4 +248,41 @@ Partial Public Class PartneriForm
         End If
     End Sub
 
+    ''' <summary>
+    ''' Deletes the focused partner on the server (CloudSifrarnici Brisi_Partneri) after a yes, as the
+    ''' other code lists delete: an answer lists the message numbers of the records that still use the
+    ''' partner (nothing is deleted); otherwise the partner leaves the cache and the list.
+    ''' </summary>
+    Private Sub Brisi()
+        Dim sifra As String = FokusiranaSifra()
+        If Not btnBrisi.Enabled OrElse sifra = "" Then Exit Sub
+        ShowYesNo(LR(2362, -1) & " " & sifra & " - " & NullToPrazno(classPartneri.GetPartnerNaziv(sifra)), "", LR(21, -1), False)
+        If gYesNo <> 1 Then Exit Sub
+        Dim odgovor As String
+        Dim ws As New CloudSifrarnici.CloudSifrarniciClient
+        ws.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        ws.ClientCredentials.UserName.Password = gAutoLoginPassword
+        ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudSifrarnici"))
+        Try
+            odgovor = ws.Brisi_Partneri(gFirmaGUID, sifra)
+            ws.Close()
+        Catch ex As Exception
+            ws.Abort()
+            GlobalServiceMessage("PartneriForm-Brisi", ex.ToString)
+            Exit Sub
+        End Try
+        If Not String.IsNullOrWhiteSpace(odgovor) Then
+            WarningMessage(LR(432) & vbCrLf & String.Join(vbCrLf, odgovor.Split("|"c).Select(Function(n) " - " & If(IsNumeric(n), LR(CInt(n)), n))) & vbCrLf & LR(433))
+            Exit Sub
+        End If
+        Dim red As DataRow = classPartneri.cachePartneri.Rows.Find(sifra)
+        If red IsNot Nothing Then classPartneri.cachePartneri.Rows.Remove(red)
+        classPartneri.cachePartneri.AcceptChanges()
+        PopulateGrid()
+    End Sub
+
+    Private Sub btnBrisi_Click(sender As Object, e As EventArgs) Handles btnBrisi.Click
+        Brisi()
+    End Sub
+
 End Class
