@@ -247,6 +247,14 @@ Partial Public Class NarudzbeDobavForm
     Private Sub txtSifra_Validated(sender As Object, e As EventArgs) Handles txtSifra.Validated
         If txtSifra.Text <> "" Then PostaviStvariZaArtikal(txtSifra.Text, isNew OrElse txtSifra.Text <> myOldSifra)
     End Sub
+    ''' <summary>The notes list, whole, as the other documents open it; the chosen note is added to the order's note on a line of its own.</summary>
+    Private Sub lblNapomena_Click(sender As Object, e As EventArgs) Handles lblNapomena.Click
+        DelegatNapomene = "Napomena"
+        Using f As New NapomeneForm With {.VrstaPoziva = VrstaPozivaEnum.Sifra}
+            f.SetNapomeneCallBack = New SetNapomeneDelegat(Sub(n As String) txtNapomena.Text = If(String.IsNullOrWhiteSpace(txtNapomena.Text), n, txtNapomena.Text & ControlChars.NewLine & n))
+            f.ShowDialog(Me)
+        End Using
+    End Sub
 #End Region
 
 End Class

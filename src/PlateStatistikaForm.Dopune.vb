@@ -126,4 +126,10 @@ Partial Public Class PlateStatistikaForm
         Close()
     End Sub
 
+    ''' <summary>The title-bar help button opens the chapter of the payroll statistics (Place - Izvjestaji - Statistika, 160203).</summary>
+    Private Sub PlateStatistikaForm_HelpButtonClicked(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.HelpButtonClicked
+        HelpPoziv(PoglavljeHelpa.Place_Izvjestaji_Statistika)
+        e.Cancel = True
+    End Sub
+
 End Class

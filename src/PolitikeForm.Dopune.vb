@@ -136,4 +136,68 @@ Partial Public Class PolitikeForm
         PrikaziAkciju(Function(pol, sklad) New RMLabelePopust2x4(sklad, pol), sender Is cm_AkcijeLabele2x4Naziv)
     End Sub
 
+    ''' <summary>A day of a date editor with the time of a time editor (the wizard's "date H:M:S").</summary>
+    Private Shared Function DatumSaVremenom(ByVal datum As Object, ByVal vrijeme As Object, ByVal zadano As Date) As Date
+        Dim d As Date = If(datum Is Nothing OrElse IsDBNull(datum), zadano, CDate(datum)).Date
+        If vrijeme Is Nothing OrElse IsDBNull(vrijeme) Then Return d
+        Return d.Add(CDate(vrijeme).TimeOfDay)
+    End Function
+
+    ''' <summary>
+    ''' Saves the policy in the editor (POL_ID MyID, 0 for a new one) through classPolitike.Snimi as the
+    ''' policy wizard saves its rows: the inverse of Izmjeni, an empty field stored as "%" (every value);
+    ''' the name is required. The list then shows the policies again.
+    ''' </summary>
+    Private Sub Snimi()
+        If String.IsNullOrWhiteSpace(POL_NAZIV_2.Text) Then
+            WarningMessage(LR(176, -1) & ControlChars.CrLf & " - " & lblNaziv.Text & ControlChars.CrLf & ControlChars.CrLf & LR(352, -1))
+            POL_NAZIV_2.Focus()
+            Exit Sub
+        End If
+        Dim DT As DataTable = classPolitike.cachePolitike.Clone
+        Dim row As DataRow = DT.NewRow
+        row("POL_ID") = MyID
+        row("POL_KUPACDOBAVLJAC") = MyPosiljalac
+        row("POL_NAZIV") = POL_NAZIV_2.Text
+        row("POL_TIPPARTNERA") = classPolitike.Prazno2Posto(POL_TIPPARTNERA_2.EditValue)
+        row("POL_PARTNER") = classPolitike.Prazno2Posto(POL_PARTNER_2.Text)
+        row("POL_PROIZVODJAC") = classPolitike.Prazno2Posto(POL_PROIZVODJAC_2.Text)
+        row("POL_GRUPA") = classPolitike.Prazno2Posto(POL_GRUPA_2.EditValue)
+        row("POL_SIFRA") = classPolitike.Prazno2Posto(POL_SIFRA_2.EditValue)
+        row("POL_VP") = NullToNula(POL_VP_2.EditValue)
+        row("POL_MP") = NullToNula(POL_MP_2.EditValue)
+        row("POL_PRO") = NullToNula(POL_PRO_2.EditValue)
+        row("POL_PRIORITET") = NullToNula(POL_PRIORITET_2.EditValue)
+        row("POL_VRIJEDIOD") = DatumSaVremenom(POL_VRIJEDIOD_2.EditValue, teVrijediOd.EditValue, #1/1/2010#)
+        row("POL_VRIJEDIDO") = DatumSaVremenom(POL_VRIJEDIDO_2.EditValue, teVrijediDo.EditValue, #1/1/2099#)
+        row("POL_TIP") = CInt(NullToNula(POL_TIP_2.EditValue))
+        row("POL_AKTIVNO") = ceAktivno.Checked
+        row("POL_DATUM_VRIJEME") = Now
+        row("POL_SKLADISTE") = classPolitike.Prazno2Posto(POL_SKLADISTE_2.EditValue)
+        row("POL_MARKA") = classPolitike.Prazno2Posto(POL_MARKA_2.Text)
+        row("POL_RANG") = classPolitike.Prazno2Posto(POL_RANG_2.Text)
+        row("POL_KATEGORIJA") = "%"
+        row("POL_SUPERPOLJE") = If(NullToNula(POL_SUPERPOLJE_2.EditValue) <> 0, 1, 0)
+        DT.Rows.Add(row)
+        Dim klsP As New classPolitike
+        klsP.Snimi(DT)
+        Sviraj("SNIMI")
+        LockBasicWindow(False)
+        PopulateGrid()
+    End Sub
+
+    Private Sub btnSnimi_Click(sender As Object, e As EventArgs) Handles btnSnimi.Click
+        Snimi()
+    End Sub
+
+    ''' <summary>The title-bar help button opens the chapter of this kind of policies: customers (1713), suppliers (1714) or internal (1717).</summary>
+    Private Sub PolitikeForm_HelpButtonClicked(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.HelpButtonClicked
+        Select Case MyPosiljalac
+            Case 0 : HelpPoziv(PoglavljeHelpa.Sifrarnici_PolitikeKupci)
+            Case 1 : HelpPoziv(PoglavljeHelpa.Sifrarnici_PolitikeDobavljaci)
+            Case Else : HelpPoziv(PoglavljeHelpa.Sifrarnici_InternePolitike)
+        End Select
+        e.Cancel = True
+    End Sub
+
 End Class

@@ -332,4 +332,35 @@ Partial Public Class RMNarudzbeKupacaForm
     End Sub
 #End Region
 
+    ''' <summary>
+    ''' The discount breakdown of the line (FakturePopustiForm, as FaktureSchedule opens it): the chosen
+    ''' names and percentages go back into the line's discount fields and the line is recalculated.
+    ''' </summary>
+    Private Sub btnPopustOpis_Click(sender As Object, e As EventArgs) Handles btnPopustOpis.Click
+        Using f As New FakturePopustiForm With {.myPopusti = txtPopustracunica.Tag, .myPopustiOpis = txtPopustOpis.Tag}
+            f.SetPopustiCallBack = Sub(nazivi As String, popusti As String, ukupno As Decimal)
+                                       txtPopustOpis.EditValue = classPolitike.BazaToDisplay_Naziv(nazivi) : txtPopustOpis.Tag = nazivi
+                                       txtPopustracunica.EditValue = classPolitike.BazaToDisplay_Broj(popusti) : txtPopustracunica.Tag = popusti
+                                       cePopustPos.EditValue = FMDec(ukupno, 2)
+                                       PreracunStavki(cePopustPos)
+                                   End Sub
+            f.ShowDialog()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Lines of the focused order from the items of its contract (NarudzbeOdUgovoraForm, as the supplier
+    ''' orders open it, for a customer: myIsKupac 1); the lines are shown again when it is done.
+    ''' </summary>
+    Private Sub btnOdUgovora_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnOdUgovora.ItemClick
+        If GVZag.FocusedRowHandle < 0 Then Exit Sub
+        Dim ugovor As String = NullToPrazno(GVZag.GetFocusedRowCellValue(colRMZ_REAL_UGOVORID))
+        If ugovor = "" OrElse ugovor = "0" Then Exit Sub
+        Dim zag As Integer = CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID))
+        Dim f As New NarudzbeOdUgovoraForm With {.myUgovorID = CInt(ugovor), .myZagID = zag, .myVD = CShort(_vrstaDokumenta), .myVS = CShort(_vrstaSkladista),
+                                                 .mySkladID = CInt(GVZag.GetFocusedRowCellValue(colRMZ_SKLADISTE)), .myIsKupac = 1, .MdiParent = MdiParent,
+                                                 .myRepopulateCallback = Sub() PopulateGridStavke(zag)}
+        f.Show()
+    End Sub
+
 End Class
