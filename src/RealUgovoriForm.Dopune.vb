@@ -202,4 +202,112 @@ Partial Public Class RealUgovoriForm
         If e.Button = MouseButtons.Left AndAlso e.Clicks >= 2 AndAlso e.RowHandle >= 0 Then IzmjeniAlert()
     End Sub
 
+#Region "Eurostat i dokumenti"
+
+    ''' <summary>The Eurostat panel over its grid: the buttons turn to save and cancel, as for the alerts.</summary>
+    Private Sub LockEurostat(Ulaz As Boolean)
+        GPEurostat.Visible = Ulaz
+        cmdNoviEurostat.Text = If(Ulaz, LR(162, 0), LR(157, 0))
+        cmdIzmjeniEurostat.Text = If(Ulaz, LR(15, 0), LR(158, 0))
+        btnPrintaj.Enabled = Not Ulaz
+        btnIzlaz.Enabled = Not Ulaz
+    End Sub
+
+    ''' <summary>The focused Eurostat amount of the contract in the panel.</summary>
+    Private Sub IzmjeniEurostat()
+        If GVEurostat.FocusedRowHandle < 0 Then Exit Sub
+        MyEurostatID = NullToInt32(GVEurostat.GetFocusedRowCellValue(colUGE_ID))
+        deEurostatDatum.EditValue = GVEurostat.GetFocusedRowCellValue(colUGE_DATUM)
+        ceEurostatIznos.EditValue = NullToNula(GVEurostat.GetFocusedRowCellValue(colUGE_IZNOS))
+        isNewEurostat = False
+        LockEurostat(True)
+        deEurostatDatum.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' Saves the panel's Eurostat amount of the contract (MyID) through CloudReal.Ugovori_Snimi_EuroStat
+    ''' (new when isNewEurostat): its grid's columns and the contract id (UGE_UG_ID, as the alerts send
+    ''' AL_UG_ID); then the amounts are read again and the panel closes. A date is needed.
+    ''' </summary>
+    Private Sub SnimiEurostat()
+        If deEurostatDatum.EditValue Is Nothing Then
+            WarningMessage(LR(176, -1) + vbNewLine + " - " + lblEurostatDatum.Text + vbNewLine + vbNewLine + LR(352, -1))
+            Exit Sub
+        End If
+        Dim dt As New DataTable("DT")
+        dt.Columns.Add("UGE_ID", GetType(Integer))
+        dt.Columns.Add("UGE_UG_ID", GetType(Integer))
+        dt.Columns.Add("UGE_DATUM", GetType(Date))
+        dt.Columns.Add("UGE_IZNOS", GetType(Decimal))
+        dt.Rows.Add(MyEurostatID, MyID, CDate(deEurostatDatum.EditValue), NullToNula(ceEurostatIznos.EditValue))
+        Using DS As New DataSet("DS")
+            DS.Tables.Add(dt)
+            Dim odgovor As String = ""
+            Dim ws As CloudRealEstate.CloudRealClient = KlijentReal()
+            Try
+                ws.Ugovori_Snimi_EuroStat(gFirmaGUID, DS, isNewEurostat, odgovor)
+                ws.Close()
+            Catch ex As Exception
+                ws.Abort()
+                odgovor = ex.ToString
+            End Try
+            If odgovor <> "" Then GlobalServiceMessage("RealUgovor_Snimi_EuroStat", odgovor)
+        End Using
+        Sviraj("STAVKA")
+        PopulateGridEuroStat()
+        LockEurostat(False)
+    End Sub
+
+    Private Sub cmdNoviEurostat_Click(sender As Object, e As EventArgs) Handles cmdNoviEurostat.Click
+        If GPEurostat.Visible Then
+            SnimiEurostat()
+            Exit Sub
+        End If
+        MyEurostatID = 0
+        deEurostatDatum.EditValue = Today
+        ceEurostatIznos.EditValue = FormatNumber(0, 2)
+        isNewEurostat = True
+        LockEurostat(True)
+        deEurostatDatum.Focus()
+    End Sub
+
+    Private Sub cmdIzmjeniEurostat_Click(sender As Object, e As EventArgs) Handles cmdIzmjeniEurostat.Click
+        If GPEurostat.Visible Then
+            LockEurostat(False)
+        Else
+            IzmjeniEurostat()
+        End If
+    End Sub
+
+    Private Sub GVEurostat_KeyDown(sender As Object, e As KeyEventArgs) Handles GVEurostat.KeyDown
+        If e.KeyCode = Keys.Enter Then IzmjeniEurostat()
+    End Sub
+
+    Private Sub GVEurostat_RowClick(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowClickEventArgs) Handles GVEurostat.RowClick
+        If e.Button = MouseButtons.Left AndAlso e.Clicks >= 2 AndAlso e.RowHandle >= 0 Then IzmjeniEurostat()
+    End Sub
+
+    ''' <summary>A file added to the contract's documents (classDocumentManager.Browse, the contracts' folder DOCPARENT.Ugovori), then the list again.</summary>
+    Private Sub cmdNoviDok_Click(sender As Object, e As EventArgs) Handles cmdNoviDok.Click
+        If GView.FocusedRowHandle < 0 Then Exit Sub
+        Dim odgovor As String = classDocumentManager.Browse(DOCPARENT.Ugovori, CInt(GView.GetRowCellValue(GView.FocusedRowHandle, col_UgovorID)), String.Empty)
+        If odgovor.StartsWith("ERROR:") Then WarningMessage(odgovor)
+        PopulateGridDokumenti()
+    End Sub
+
+    ''' <summary>The focused document of the contract opens ("Folder/Ime", as the document manager opens them).</summary>
+    Private Sub OtvoriDokument()
+        If GVDokumenti.FocusedRowHandle < 0 Then Exit Sub
+        classDocumentManager.Open(NullToPrazno(GVDokumenti.GetFocusedRowCellValue(colDirektorij)) & "/" & NullToPrazno(GVDokumenti.GetFocusedRowCellValue(colNaziv)))
+    End Sub
+
+    Private Sub GVDokumenti_KeyDown(sender As Object, e As KeyEventArgs) Handles GVDokumenti.KeyDown
+        If e.KeyCode = Keys.Enter Then OtvoriDokument()
+    End Sub
+
+    Private Sub GVDokumenti_RowClick(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowClickEventArgs) Handles GVDokumenti.RowClick
+        If e.Button = MouseButtons.Left AndAlso e.Clicks >= 2 AndAlso e.RowHandle >= 0 Then OtvoriDokument()
+    End Sub
+#End Region
+
 End Class
