@@ -230,4 +230,54 @@ Partial Public Class UgovoriODForm
         pt.ShowRibbonPreview()
     End Sub
 
+    ''' <summary>The title-bar help button opens the chapter of the contracts for work (Place - Ugovori o djelu, 160501).</summary>
+    Private Sub UgovoriODForm_HelpButtonClicked(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.HelpButtonClicked
+        HelpPoziv(PoglavljeHelpa.Place_Ugovori_UgovorioDjelu)
+        e.Cancel = True
+    End Sub
+
+    ''' <summary>The icon flag of a document by its extension, as the other document lists set colDOCFLAG: 6 Word, 2 Excel, 4 PDF, 3 image, 7 archive, 5 other.</summary>
+    Private Shared Function ZastavicaDokumenta(ByVal dokument As String) As Integer
+        Select Case IO.Path.GetExtension(dokument)
+            Case ".doc", ".docx" : Return 6
+            Case ".xls", ".xlsx" : Return 2
+            Case ".pdf" : Return 4
+            Case ".jpg", ".png" : Return 3
+            Case ".zip", ".rar" : Return 7
+        End Select
+        Return 5
+    End Function
+
+    ''' <summary>A contract's row (by UG_ID) gets its document: the stored path (colUG_DDC) and the flag.</summary>
+    Private Sub UpisiDokument(ByVal zaID As String, ByVal dokument As String)
+        Dim red As Integer = GView.LocateByValue(0, colUG_ID, CInt(zaID))
+        If red < 0 Then Exit Sub
+        GView.SetRowCellValue(red, colDOCFLAG, ZastavicaDokumenta(dokument))
+        GView.SetRowCellValue(red, colUG_DDC, dokument)
+    End Sub
+
+    ''' <summary>The contract's description for its document: number, date and partner.</summary>
+    Private Function OpisUgovora() As String
+        Return LR(523, -1) & ": " & NullToPrazno(GView.GetFocusedRowCellValue(colUG_BROJ)) & " (" & NullToPrazno(GView.GetFocusedRowCellValue(colUG_DATUM)) & ") " & NullToPrazno(GView.GetFocusedRowCellValue(colUG_PARTNER))
+    End Function
+
+    ''' <summary>A file attached to the focused contract (classDocumentManager.Browse, the contracts' folder), as the other lists attach theirs: the first path it gives is kept.</summary>
+    Private Sub cm_new_Click(sender As Object, e As EventArgs) Handles cm_new.Click
+        If GView.FocusedRowHandle < 0 Then Exit Sub
+        Dim id As Integer = CInt(GView.GetFocusedRowCellValue(colUG_ID))
+        Dim dokument As String = classDocumentManager.Browse(DOCPARENT.Ugovori, id, OpisUgovora())
+        If String.IsNullOrWhiteSpace(dokument) OrElse dokument.StartsWith("ERROR:") Then Exit Sub
+        UpisiDokument(CStr(id), dokument.Split("|"c)(0))
+    End Sub
+
+    ''' <summary>A document from the upload folder attached to the focused contract (DocManUploadTempForm), as the other lists do.</summary>
+    Private Sub cm_new_temp_Click(sender As Object, e As EventArgs) Handles cm_new_temp.Click
+        If GView.FocusedRowHandle < 0 Then Exit Sub
+        SetHourGlass(True)
+        Using frm As New DocManUploadTempForm() With {.NoviOpis = OpisUgovora(), .Vrsta = DOCPARENT.Ugovori, .DocID = CInt(GView.GetFocusedRowCellValue(colUG_ID))}
+            frm.SetDocCallback = New SetPartnerDelegat(AddressOf UpisiDokument)
+            frm.ShowDialog()
+        End Using
+    End Sub
+
 End Class
