@@ -176,26 +176,18 @@ Partial Public Class FaktureSchedule
         LockBasicWindow(0)
     End Sub
 
-    Private Sub btnOtkaziZag_Click(sender As Object, e As EventArgs) Handles btnOtkaziZag.Click
+    ''' <summary>Either panel's Otkazi leaves it unsaved.</summary>
+    Private Sub btnOtkazi_Click(sender As Object, e As EventArgs) Handles btnOtkaziZag.Click, btnOtkaziSta.Click
         LockBasicWindow(0)
         Sviraj("OTKAZ")
     End Sub
 
-    Private Sub btnNovaStavka_Click(sender As Object, e As EventArgs) Handles btnNovaStavka.Click
-        UnosStavke(True, True)
-    End Sub
-
-    Private Sub btnIzmjeniStavku_Click(sender As Object, e As EventArgs) Handles btnIzmjeniStavku.Click
-        UnosStavke(False, True)
+    Private Sub btnNovaIzmjeniStavku_Click(sender As Object, e As EventArgs) Handles btnNovaStavka.Click, btnIzmjeniStavku.Click
+        UnosStavke(sender Is btnNovaStavka, True)
     End Sub
 
     Private Sub btnSnimiSta_Click(sender As Object, e As EventArgs) Handles btnSnimiSta.Click
         SnimiStavkuIUpisi()
-    End Sub
-
-    Private Sub btnOtkaziSta_Click(sender As Object, e As EventArgs) Handles btnOtkaziSta.Click
-        LockBasicWindow(0)
-        Sviraj("OTKAZ")
     End Sub
 
     Private Sub GCSta_DoubleClick(sender As Object, e As EventArgs) Handles GCSta.DoubleClick
