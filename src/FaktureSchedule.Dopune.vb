@@ -165,6 +165,118 @@ Partial Public Class FaktureSchedule
         If isNew Then UnosStavke(True, False) Else LockBasicWindow(0)
     End Sub
 
+    ''' <summary>A text of digits in the given layout (the schedule's yyyyMMdd and HHmmss) as a date.</summary>
+    Private Shared Function IzRasporeda(ByVal tekst As String, ByVal oblik As String) As Date
+        Return Date.ParseExact(tekst.PadLeft(oblik.Length, "0"c), oblik, Globalization.CultureInfo.InvariantCulture)
+    End Function
+
+    ''' <summary>
+    ''' The template's saved schedule (classSCHZag.COL_JOB_SCHEDULER, the fields SnimiZaglavlje sends) back in
+    ''' the recurrence editors: 4 daily, 8 weekly, 16 monthly by day, 32 monthly by weekday (through
+    ''' PretvoriUWeekOfMonth and PretvoriUWeekDays); the start, the run time and the end ("99991231" none).
+    ''' </summary>
+    Private Sub PostaviPonavljanje(ByVal raspored As classSCHZag.subSchedule)
+        ceOmogucen.Checked = (raspored.P0_Enabled <> 0)
+        Select Case raspored.P1_freq_type
+            Case 4
+                rgPonavljanje.EditValue = 0
+                DnevnoPonavljanje.RecurrenceInfo.Periodicity = raspored.P2_freq_interval
+            Case 8
+                rgPonavljanje.EditValue = 1
+                SedmicnoPonavljanje.RecurrenceInfo.Periodicity = raspored.P6_freq_recurrence_factor
+                SedmicnoPonavljanje.RecurrenceInfo.WeekDays = CType(raspored.P2_freq_interval, DevExpress.XtraScheduler.WeekDays)
+            Case 16, 32
+                rgPonavljanje.EditValue = 2
+                With MjesecnoPonavljanje.RecurrenceInfo
+                    .Periodicity = raspored.P6_freq_recurrence_factor
+                    If raspored.P1_freq_type = 16 Then
+                        .DayNumber = raspored.P2_freq_interval
+                        .WeekOfMonth = DevExpress.XtraScheduler.WeekOfMonth.None
+                    Else
+                        .WeekOfMonth = PretvoriUWeekOfMonth(raspored.P5_freq_relative_interval)
+                        .WeekDays = PretvoriUWeekDays(raspored.P2_freq_interval)
+                    End If
+                End With
+        End Select
+        deDatumOd.EditValue = IzRasporeda(raspored.P7_active_start_date, "yyyyMMdd")
+        vrijemeIzvrsavanja.Time = IzRasporeda(raspored.P9_active_start_time, "HHmmss")
+        ceBezKrajnjegDatuma.Checked = (raspored.P8_active_end_date = "99991231")
+        ceKrajnjiDatum.Checked = Not ceBezKrajnjegDatuma.Checked
+        If ceKrajnjiDatum.Checked Then deKrajnjiDatum.EditValue = IzRasporeda(raspored.P8_active_end_date, "yyyyMMdd")
+    End Sub
+
+    ''' <summary>
+    ''' Reads the focused template into clZag and the header editors, the inverse of SnimiZaglavlje, with the
+    ''' names of its partner, account, unit and driver, and its schedule and job (jobID) for the next save.
+    ''' </summary>
+    Private Sub LoadZaglavlje()
+        zagid = CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID))
+        myFazRowIndex = GVZag.FocusedRowHandle
+        clZag = New classSCHZag(zagid)
+        With clZag
+            txtObrJed.Text = .P08_RMZ_OBRJED
+            Dim oj As DataRow = classObrJed.GetObrJed(.P08_RMZ_OBRJED)
+            lbnObrJed.Text = If(oj Is Nothing, "", NullToPrazno(oj("OJ_NAZIV")))
+            If vrstaDokumenta = VrsteDokumenata.MaloprodajneFakture Or vrstaDokumenta = VrsteDokumenata.ProizvodneFakture Or vrstaDokumenta = VrsteDokumenata.VeleprodajneFakture Then
+                ComboVrstaFakture.EditValue = .P10_RMZ_PodVD
+                GLETenderi.EditValue = .P36_RMZ_REAL_UGOVORID
+            Else
+                GLETenderi.EditValue = .P10_RMZ_PodVD
+            End If
+            txtNapomena.Text = .P12_RMZ_NAPOMENA
+            txtKupac.Text = .P13_RMZ_PARTNER
+            lbnKupac.Text = classPartneri.GetPartnerNaziv(.P13_RMZ_PARTNER)
+            txtKontoPar.Text = .P14_RMZ_KONTOPAR
+            Using k As New classKonta(.P14_RMZ_KONTOPAR)
+                lbnKontoPar.Text = k.NazivKonta
+            End Using
+            txtPrimalac.Text = .P15_RMZ_PRIMALAC
+            txtPrimalacOpis.Text = .P16_RMZ_PRIMALACOPIS
+            txtDpoDani.Text = CStr(.P17_RMZ_DPODANI)
+            ceStatVrijednostIzvoza.EditValue = .P19_RMZ_STATVRIJEDNOST
+            partnerKnjigaKIF = .P23_RMZ_PDVKNJIGA
+            txtOtpremnica.Text = .P24_RMZ_DOKPRATECI
+            deDatumOtpreme.EditValue = MinDatumToNothing(.P25_RMZ_DATDOKPRATECI)
+            txtOznaka.Text = .P33_RMZ_POS_SIFRAOSIGURANJA
+            LookUpValuta.EditValue = .P40_RMZ_VALUTA
+            cboNacinIsporuke.SelectedIndex = .P42_RMZ_ISPORUKA_NACIN
+            cboStatusIsporuke.SelectedIndex = .P43_RMZ_ISPORUKA_STATUS
+            ceBesplatnaIsporuka.Checked = .P44_RMZ_ISPORUKA_BESPLATNA
+            txtBrojIsporuke.Text = CStr(.P45_RMZ_ISPORUKA_BROJ)
+            txtVozac.Text = .P47_RMZ_VOZAC
+            lbnVozac.Text = classPartneri.GetPartnerNaziv(.P47_RMZ_VOZAC)
+            txtNarudzba.Text = .P48_RMZ_NARUDZBA
+            deDatumNarudzbe.EditValue = MinDatumToNothing(.P49_RMZ_DATNARUDZBE)
+            ceOmogucen.Checked = (.P50_RMZ_AKTIVNO = 1)
+            jobID = If(String.IsNullOrEmpty(.P54_RMZ_SCH_GUID), Guid.NewGuid, New Guid(.P54_RMZ_SCH_GUID))
+            If .COL_JOB_SCHEDULER IsNot Nothing Then PostaviPonavljanje(.COL_JOB_SCHEDULER)
+        End With
+    End Sub
+
+    ''' <summary>Opens the focused template's header for changes.</summary>
+    Private Sub IzmjeniZaglavlje()
+        If Not btnIzmjeniZaglavlje.Enabled OrElse GVZag.FocusedRowHandle < 0 Then Exit Sub
+        SetHourGlass(True)
+        IsprazniEditore(pnlZag)
+        LoadZaglavlje()
+        isNew = False
+        LockBasicWindow(1)
+        txtKupac.Focus()
+        SetHourGlass(False)
+    End Sub
+
+    Private Sub btnIzmjeniZaglavlje_Click(sender As Object, e As EventArgs) Handles btnIzmjeniZaglavlje.Click
+        IzmjeniZaglavlje()
+    End Sub
+
+    Private Sub GCZag_DoubleClick(sender As Object, e As EventArgs) Handles GCZag.DoubleClick
+        If FaktureForm.KliknutRed(GVZag, GCZag) Then IzmjeniZaglavlje()
+    End Sub
+
+    Private Sub GVZag_KeyDown(sender As Object, e As KeyEventArgs) Handles GVZag.KeyDown
+        If e.KeyCode = Keys.Enter Then IzmjeniZaglavlje()
+    End Sub
+
     Private Sub btnNovoZaglavlje_Click(sender As Object, e As EventArgs) Handles btnNovoZaglavlje.Click
         NovoZaglavlje()
     End Sub
