@@ -363,4 +363,17 @@ Partial Public Class RMNarudzbeKupacaForm
         f.Show()
     End Sub
 
+    ''' <summary>
+    ''' The stock grid's warehouse cell shows the warehouse's name as its hint, as RMArtikalInfoForm's
+    ''' warehouse grid does; other cells keep no hint.
+    ''' </summary>
+    Private Sub ToolTipController1_GetActiveObjectInfo(sender As Object, e As DevExpress.Utils.ToolTipControllerGetActiveObjectInfoEventArgs) Handles ToolTipController1.GetActiveObjectInfo
+        If e.SelectedControl IsNot GCSkladista Then Exit Sub
+        Dim hi As DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitInfo = GVSkladista.CalcHitInfo(e.ControlMousePosition)
+        If Not hi.InRowCell OrElse hi.Column IsNot colSKLADISTE OrElse Not IsNumeric(CStr(GVSkladista.GetRowCellValue(hi.RowHandle, colSKLADISTE))) Then Exit Sub
+        Using skl As New classSklad(CShort(GVSkladista.GetRowCellValue(hi.RowHandle, colSKLADISTE)))
+            e.Info = New DevExpress.Utils.ToolTipControlInfo(New DevExpress.XtraGrid.Views.Base.CellToolTipInfo(hi.RowHandle, hi.Column, "cell"), skl.NazivSkladista)
+        End Using
+    End Sub
+
 End Class
