@@ -87,15 +87,16 @@ Partial Public Class NarudzbeDobavZbirna
         ws.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
         ws.ClientCredentials.UserName.Password = gAutoLoginPassword
         ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRMServisi4"))
+        Dim ok As Boolean
         Try
-            If Not ws.ZbirneNar_OdbijSvuKolicinuJedneStavke(gFirmaGUID, myID, CInt(r("NAS_ID")), CStr(r("NAS_SIFRA"))) Then Exit Sub
+            ok = ws.ZbirneNar_OdbijSvuKolicinuJedneStavke(gFirmaGUID, myID, CInt(r("NAS_ID")), CStr(r("NAS_SIFRA")))
             ws.Close()
         Catch ex As Exception
             ws.Abort()
             GlobalServiceMessage("NarudzbeDobavZbirna-cm3_OdbijSveKolicine", ex.ToString)
             Exit Sub
         End Try
-        DetaljiNarudzbeCallback(NullToNula(r("NAS_PRENOS")), NullToNula(r("NAS_ODBIJENO")) + NullToNula(r("NAS_ZAOSTATAK")), 0D, CInt(r("NAS_ID")))
+        If ok Then DetaljiNarudzbeCallback(NullToNula(r("NAS_PRENOS")), NullToNula(r("NAS_ODBIJENO")) + NullToNula(r("NAS_ZAOSTATAK")), 0D, CInt(r("NAS_ID")))
     End Sub
 
     ''' <summary>Closes the central-warehouse panel, as btnOtkazCjen closes the ordering panel.</summary>
