@@ -74,6 +74,187 @@ Partial Public Class FUFaktureForm
         If ZavrsiSnimanjeReda(GVZag, colID, OldID, newID, sMessage) Then btnNovaStavka.Enabled = True
     End Sub
 
+#Region "Zaglavlje i stavke"
+    ''' <summary>
+    ''' The screen's start, as its siblings FaktureForm and FaktureSchedule start: quantities with at
+    ''' most 3 decimals, the layout files of this document kind, the tariff and currency lookups, the
+    ''' year box on the journal and the headers of warehouse 1 (the one its print, posting and
+    ''' services use), with the lines of the first.
+    ''' </summary>
+    Private Sub FUFaktureForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        isLoading = True
+        mySklad = 1
+        myGK = Math.Min(gK, 3)
+        putDoXMLFaz = String.Format("{0}\Line_FUFaktZag_{1}.xml", My.Computer.FileSystem.SpecialDirectories.MyDocuments, CShort(myVrstaDokumenta))
+        putDoXMLFas = String.Format("{0}\Line_FUFaktSta_{1}.xml", My.Computer.FileSystem.SpecialDirectories.MyDocuments, CShort(myVrstaDokumenta))
+        LoadUserSettings()
+        LookUpTarifa.Properties.DataSource = classTarife.PopulateLookUpTarife()
+        LookUpTarifa.Properties.ValueMember = "VM"
+        LookUpTarifa.Properties.DisplayMember = "VM"
+        LookUpValuta.Properties.DataSource = classKursnaLista.PopulateLookUpValuta
+        LookUpValuta.Properties.ValueMember = "VALUTA"
+        LookUpValuta.Properties.DisplayMember = "DISPLAY"
+        LockBasicWindow(0)
+        myPRIKAZ = 0
+        PopulateCboGodina()
+        PopulateGridZaglavlja()
+        isLoading = False
+        If GVZag.FocusedRowHandle >= 0 Then PopulateGridStavke(GVZag.GetFocusedRowCellValue(colID))
+        ButtonsEnabled()
+    End Sub
+
+    ''' <summary>A new invoice (or pro-forma) of the warehouse under a temporary id, dated today with the next free number; btnSnimiZag saves it.</summary>
+    Private Sub NovoZaglavlje()
+        If Not btnNovoZaglavlje.Enabled Then Exit Sub
+        ClearZaglavlje()
+        isNew = True
+        clZag = New classRMZag
+        zagID = NewInt()
+        deDatum.EditValue = Today
+        txtBroj.Text = clZag.DajMiNoviBrojFakture(mySklad, Year(Now), myVrstaDokumenta, False, "")
+        LockBasicWindow(1)
+        txtBroj.Focus()
+    End Sub
+
+    ''' <summary>Opens the focused invoice's header for changes.</summary>
+    Private Sub IzmjeniZaglavlje()
+        If Not btnIzmjeniZaglavlje.Enabled OrElse GVZag.FocusedRowHandle < 0 Then Exit Sub
+        ClearZaglavlje()
+        LoadZaglavlje()
+        isNew = False
+        LockBasicWindow(1)
+        txtBroj.Focus()
+    End Sub
+
+    ''' <summary>Reads the focused invoice (classRMZag) into its header editors, the inverse of SnimiZaglavlje.</summary>
+    Private Sub LoadZaglavlje()
+        zagID = GVZag.GetFocusedRowCellValue(colID)
+        myFazRowIndex = GVZag.FocusedRowHandle
+        clZag = New classRMZag(zagID)
+        isLoading = True
+        txtBroj.Text = clZag.P03_RMZ_DOK
+        deDatum.EditValue = clZag.P04_RMZ_DATDOK
+        txtObrJed.Text = NullToPrazno(clZag.P08_RMZ_OBRJED)
+        lbnObrJed.Text = NullToPrazno(clZag.F08_OBRJEDNAZIV)
+        If myVrstaDokumenta = VrsteDokumenata.VeleprodajneFakture Then ComboVrstaFakture.EditValue = clZag.P10_RMZ_PodVD
+        txtNapomena.Text = clZag.P12_RMZ_NAPOMENA
+        txtKupac.Text = clZag.P13_RMZ_PARTNER
+        lbnKupac.Text = NullToPrazno(clZag.F13_PARTNERNAZIV)
+        txtKontoPar.Text = clZag.P14_RMZ_KONTOPAR
+        lbnKontoPar.Text = NullToPrazno(clZag.F14_KONTOPARNAZIV)
+        deDPO.EditValue = clZag.P17_RMZ_DPO
+        txtDpoDani.Text = DateDiff(DateInterval.Day, clZag.P04_RMZ_DATDOK, clZag.P17_RMZ_DPO)
+        txtBF.Text = clZag.P26_RMZ_BF
+        txtBFStornoDokumenta.Text = clZag.P27_RMZ_RF
+        LookUpValuta.EditValue = clZag.P40_RMZ_VALUTA
+        partnerKnjigaKIF = clZag.P23_RMZ_PDVKNJIGA
+        isLoading = False
+    End Sub
+
+    ''' <summary>
+    ''' Checks the header as FaktureForm does (number, date, buyer and account given; a typed buyer,
+    ''' account or unit that names nothing; the number free in the year), fills clZag and sends it
+    ''' (classRMSnimiZagAsync, kind 1, with the default payment methods when none are entered). A new
+    ''' invoice joins the grid under its temporary id, which SnimiZagEnd replaces.
+    ''' </summary>
+    Private Function SnimiZaglavlje() As Boolean
+        Dim poruka As New System.Text.StringBuilder, nepoznate As New System.Text.StringBuilder
+        Dim lFocus As Control = Nothing
+        Dim obavezna As Control() = {txtBroj, deDatum, txtKupac, txtKontoPar}, labeleObaveznih As Control() = {lblBroj, lblDatum, lblKupac, lblKontoPar}
+        For i As Integer = 0 To obavezna.Length - 1
+            If Not String.IsNullOrWhiteSpace(obavezna(i).Text) Then Continue For
+            If poruka.Length = 0 Then poruka.AppendLine(LR(176)) 'Morate upisati :
+            poruka.AppendLine(" - " & labeleObaveznih(i).Text)
+            If lFocus Is Nothing Then lFocus = obavezna(i)
+        Next
+        Dim sifre As Control() = {txtKupac, txtKontoPar, txtObrJed}, nazivi As Control() = {lbnKupac, lbnKontoPar, lbnObrJed}, labeleSifri As Control() = {lblKupac, lblKontoPar, lblObrJed}
+        For i As Integer = 0 To sifre.Length - 1
+            If String.IsNullOrWhiteSpace(sifre(i).Text) OrElse Not String.IsNullOrWhiteSpace(nazivi(i).Text) Then Continue For
+            If nepoznate.Length = 0 Then nepoznate.AppendLine(LR(177)) 'Ne postoji šifra u :
+            nepoznate.AppendLine(" - " & labeleSifri(i).Text)
+            If lFocus Is Nothing Then lFocus = sifre(i)
+        Next
+        If lFocus IsNot Nothing Then
+            WarningMessage(poruka.ToString & nepoznate.ToString & vbCrLf & LR(352)) 'Molim Vas provjerite podatke !
+            lFocus.Focus()
+            Return False
+        End If
+        If clZag.DaLiFakturaSaOvimBrojemVecPostoji(mySklad, zagID, txtBroj.Text, Year(CDate(deDatum.EditValue)), myVrstaDokumenta) Then
+            WarningMessage(LR(If(myVrstaDokumenta = VrsteDokumenata.VeleprodajneFakture, 1274, 1558))) 'U ovoj godini već postoji faktura/predračun sa istim brojem !
+            txtBroj.Focus()
+            Return False
+        End If
+        If LookUpValuta.EditValue Is Nothing Then LookUpValuta.EditValue = GetFirma.DomVal
+        If deDPO.Text = "" Then deDPO.EditValue = deDatum.EditValue
+
+        With clZag
+            .P01_RMZ_ID = zagID
+            .P02_RMZ_SKLADISTE = mySklad
+            .P03_RMZ_DOK = txtBroj.Text
+            .P04_RMZ_DATDOK = deDatum.EditValue
+            .P08_RMZ_OBRJED = txtObrJed.Text
+            .F08_OBRJEDNAZIV = lbnObrJed.Text
+            .P09_RMZ_VD = myVrstaDokumenta
+            .P10_RMZ_PodVD = If(myVrstaDokumenta = VrsteDokumenata.VeleprodajneFakture, ComboVrstaFakture.EditValue, 0)
+            .P11_RMZ_OTAC_ID = If(isNew, 0, GVZag.GetFocusedRowCellValue(colOTAC_ID))
+            .P12_RMZ_NAPOMENA = txtNapomena.Text
+            .P13_RMZ_PARTNER = txtKupac.Text
+            .F13_PARTNERNAZIV = lbnKupac.Text
+            .P14_RMZ_KONTOPAR = txtKontoPar.Text
+            .F14_KONTOPARNAZIV = lbnKontoPar.Text
+            .P15_RMZ_PRIMALAC = txtKupac.Text
+            .P17_RMZ_DPO = CDate(deDPO.EditValue)
+            .P23_RMZ_PDVKNJIGA = partnerKnjigaKIF
+            .P26_RMZ_BF = txtBF.Text
+            .P27_RMZ_RF = txtBFStornoDokumenta.Text
+            .P37_RMZ_KNJIZENO = False
+            .P40_RMZ_VALUTA = LookUpValuta.EditValue
+            .P41_RMZ_USERID = New Guid(GetUser.UserID)
+        End With
+
+        Dim Snimi As New classRMSnimiZagAsync(Me, isNew, clZag, Me.Name.ToLower, "", "")
+        Snimi.iTip = 1
+        Snimi.pomocniDT = If(dtNP Is Nothing OrElse dtNP.Rows.Count = 0, classNaciniPlacanja.VratiDefaultNacinPlacanja(VrsteSkladista.VeleprodajnoSkladiste), dtNP)
+        Snimi.oldID = zagID
+        SnimiZagThread = PokreniUPozadini(AddressOf Snimi.SnimiZag, "SnimiRMZag")
+
+        If isNew Then
+            dtZag.Rows.Add(clZag.DodajDataRow(clZag, dtZag.NewRow))
+            GCZag.RefreshDataSource()
+            GVZag.FocusedRowHandle = GVZag.LocateByValue(0, colID, zagID)
+        Else
+            clZag.IzmjeniDataRow(clZag, GVZag.GetDataRow(myFazRowIndex))
+            GCZag.RefreshDataSource()
+        End If
+        Return True
+    End Function
+
+    ''' <summary>Loads the focused line into the editors; from the button the line panel opens for changes.</summary>
+    Private Sub IzmjeniStavku(ByVal pritisnutoJeDugme As Boolean)
+        If (pritisnutoJeDugme AndAlso Not btnIzmjeniStavku.Enabled) OrElse GVSta.FocusedRowHandle < 0 Then Exit Sub
+        zagID = GVZag.GetFocusedRowCellValue(colID)
+        ClearStavke()
+        staID = CInt(GVSta.GetFocusedRowCellValue(colRMS_ID))
+        myFasRowIndex = GVSta.FocusedRowHandle
+        clSta = New classRMSta(staID)
+        isLoading = True
+        txtSifra.EditValue = clSta.P03_RMS_SIFRA
+        ceKolicina.EditValue = FMDec(clSta.P05_RMS_IZLAZ, myGK)
+        ceVPC.EditValue = FMDec(clSta.P11_RMS_VPC, gZ)
+        ceMPC.EditValue = FMDec(clSta.P12_RMS_MPC, 2)
+        cePopustPos.EditValue = FMDec(clSta.P13_RMS_POPUSTPOS, 2)
+        LookUpTarifa.EditValue = clSta.P17_RMS_TARIFA
+        txtPorezPos.EditValue = clSta.P18_RMS_POREZPOS
+        txtDodatniOpis.EditValue = clSta.P33_RMS_DODATNIOPIS
+        isLoading = False
+        PostaviStvariZaArtikal(clSta.P03_RMS_SIFRA, False)
+        PreracunStavki(ceMPC)
+        isNew = False
+        If pritisnutoJeDugme Then LockBasicWindow(2)
+        txtSifra.Focus()
+    End Sub
+#End Region
+
 #Region "Handlers"
     ''' <summary>The lines of the focused invoice, as FaktureForm shows them.</summary>
     Private Sub GVZag_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GVZag.FocusedRowChanged
@@ -84,6 +265,41 @@ Partial Public Class FUFaktureForm
             GCSta.DataSource = Nothing
         End If
         ButtonsEnabled()
+    End Sub
+
+    Private Sub btnNovoZaglavlje_Click(sender As Object, e As EventArgs) Handles btnNovoZaglavlje.Click
+        NovoZaglavlje()
+    End Sub
+
+    Private Sub btnIzmjeniZaglavlje_Click(sender As Object, e As EventArgs) Handles btnIzmjeniZaglavlje.Click
+        IzmjeniZaglavlje()
+    End Sub
+
+    Private Sub btnSnimiZag_Click(sender As Object, e As EventArgs) Handles btnSnimiZag.Click
+        If Not SnimiZaglavlje() Then Exit Sub
+        Sviraj("STAVKA")
+        LockBasicWindow(0)
+        ButtonsEnabled()
+    End Sub
+
+    Private Sub btnIzmjeniStavku_Click(sender As Object, e As EventArgs) Handles btnIzmjeniStavku.Click
+        IzmjeniStavku(True)
+    End Sub
+
+    Private Sub GCZag_DoubleClick(sender As Object, e As EventArgs) Handles GCZag.DoubleClick
+        If FaktureForm.KliknutRed(GVZag, GCZag) Then IzmjeniZaglavlje()
+    End Sub
+
+    Private Sub GCSta_DoubleClick(sender As Object, e As EventArgs) Handles GCSta.DoubleClick
+        If FaktureForm.KliknutRed(GVSta, GCSta) Then IzmjeniStavku(True)
+    End Sub
+
+    Private Sub GVZag_KeyDown(sender As Object, e As KeyEventArgs) Handles GVZag.KeyDown
+        If e.KeyCode = Keys.Enter Then IzmjeniZaglavlje()
+    End Sub
+
+    Private Sub GVSta_KeyDown(sender As Object, e As KeyEventArgs) Handles GVSta.KeyDown
+        If e.KeyCode = Keys.Enter Then IzmjeniStavku(True)
     End Sub
 
     Private Sub GVZagGVSta_MouseDown(sender As Object, e As MouseEventArgs) Handles GVZag.MouseDown, GVSta.MouseDown
