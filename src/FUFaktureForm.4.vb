@@ -76,7 +76,7 @@ Partial Public Class FUFaktureForm
         Exit Sub
     End Sub
 
-    Friend Sub PrikaziInfoProdajaArtiklaCallBack(xDT As DataTable, ByVal msg As String)
+    Public Sub PrikaziInfoProdajaArtiklaCallBack(xDT As DataTable, ByVal msg As String)
         artikalInfoThread.Abort()
         lblInfoFaktura.Text = msg
         Exit Sub

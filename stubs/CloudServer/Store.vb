@@ -133,14 +133,14 @@ Public Class Store
         ' A goods document's header (SaveZag's clZag) and line (SaveSta's clSta) are kept as rows of RMZag and RMSta;
         ' the invoices' reads give back the headers of one kind (VD), the lines of one header (ZagID), one header or line (Niz).
         If ulaz.ContainsKey("clZag") OrElse ulaz.ContainsKey("clSta") Then Return SnimiDokument(firma, op, If(ulaz.ContainsKey("clZag"), ulaz("clZag"), ulaz("clSta")), If(ulaz.ContainsKey("clZag"), "RMZag", "RMSta"))
-        Dim dokumenti As String() = Nothing
+        Dim citanje As String() = Nothing
         Select Case op.Name
-            Case "PopulateGridFaktZagByte" : dokumenti = {"RMZag", "RMZ_VD", "VD"}
-            Case "PopulateGridFaktSta" : dokumenti = {"RMSta", "RMZ_ID", "ZagID"}
-            Case "LoadZag" : If op.Contract = "ICloudRM" Then dokumenti = {"RMZag", "RMZ_ID", "Niz"}
-            Case "LoadSta" : If op.Contract = "ICloudRM" Then dokumenti = {"RMSta", "RMS_ID", "Niz"}
+            Case "PopulateGridFaktZagByte" : citanje = {"RMZag", "RMZ_VD", "VD"}
+            Case "PopulateGridFaktSta" : citanje = {"RMSta", "RMZ_ID", "ZagID"}
+            Case "LoadZag" : If op.Contract = "ICloudRM" Then citanje = {"RMZag", "RMZ_ID", "Niz"}
+            Case "LoadSta" : If op.Contract = "ICloudRM" Then citanje = {"RMSta", "RMS_ID", "Niz"}
         End Select
-        If dokumenti IsNot Nothing Then Return New Dictionary(Of String, Object) From {{"", Napravi(op.ReturnType, "Result", Dokumenti(firma, dokumenti(0), dokumenti(1), ulaz(dokumenti(2))), vrsta, Nothing)}, {"sMessage", ""}}
+        If citanje IsNot Nothing Then Return New Dictionary(Of String, Object) From {{"", Napravi(op.ReturnType, "Result", Dokumenti(firma, citanje(0), citanje(1), ulaz(citanje(2))), vrsta, Nothing)}, {"sMessage", ""}}
         ' The values sent (not the ByRef ones, which come back): scalars filter a read or a delete, and a save of scalars alone keeps them.
         Dim povratni = op.Params.Where(Function(p) p.IsByRef).Select(Function(p) p.Name).ToList()
         Dim skalari = ulaz.Where(Function(p) Not povratni.Contains(p.Key) AndAlso p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) < 0 AndAlso p.Value IsNot Nothing AndAlso (TypeOf p.Value Is String OrElse p.Value.GetType().IsPrimitive OrElse TypeOf p.Value Is Decimal OrElse TypeOf p.Value Is Guid)).ToList()
