@@ -321,6 +321,30 @@ Partial Public Class FUFaktureForm
             FS.ShowDialog(Me)
         End Using
     End Sub
+
+    Private Sub Cm_NovaFakturaizPredrn_Click(sender As Object, e As EventArgs) Handles Cm_NovaFakturaizPredrn.Click
+        btnServisPredracuni_ItemClick(sender, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' A new invoice made from auxiliary documents (novi), or lines of the focused invoice from them,
+    ''' through PomDokServis as FaktureForm's services 20 and 21 do; the headers reload through
+    ''' PopulateCallbackPuni.
+    ''' </summary>
+    Private Sub PomocniDokumenti(ByVal novi As Boolean)
+        Using fZelja As New PomDokServis With {.myVD = myVrstaDokumenta, .myVS = VrsteSkladista.VeleprodajnoSkladiste, .mySklad = mySklad, .myCallBack = AddressOf PopulateCallbackPuni,
+                                               .myZagID = If(GVZag.FocusedRowHandle >= 0, CInt(GVZag.GetFocusedRowCellValue(colID)), 0), .myDT = GCZag.DataSource, .myIsNew = novi}
+            fZelja.ShowDialog(Me)
+        End Using
+    End Sub
+
+    Private Sub btnNovaFakturaIzPomocnih_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnNovaFakturaIzPomocnih.ItemClick
+        PomocniDokumenti(True)
+    End Sub
+
+    Private Sub btnServisiFakturaIzPomocnih_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnServisiFakturaIzPomocnih.ItemClick
+        PomocniDokumenti(False)
+    End Sub
 #End Region
 
 End Class
