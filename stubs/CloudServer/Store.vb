@@ -141,6 +141,9 @@ Public Class Store
             Case "LoadSta" : If op.Contract = "ICloudRM" Then citanje = {"RMSta", "RMS_ID", "Niz"}
         End Select
         If citanje IsNot Nothing Then Return New Dictionary(Of String, Object) From {{"", Napravi(op.ReturnType, "Result", Dokumenti(firma, citanje(0), citanje(1), ulaz(citanje(2))), vrsta, Nothing)}, {"sMessage", ""}}
+        ' The service price list: the kept services (ART_VRSTA 347) with their prices (ART_MASA, ART_MASABRUTO) and their
+        ' income account's name; KojeStavke 0 and 1 take those for outgoing or incoming invoices (ART_DANITRAJANJA), 2 all.
+        If op.Name = "FUCjenovnik_PopulateGrid" Then Return New Dictionary(Of String, Object) From {{"", Usluge(firma, CInt(ulaz("KojeStavke")))}}
         ' The values sent (not the ByRef ones, which come back): scalars filter a read or a delete, and a save of scalars alone keeps them.
         Dim povratni = op.Params.Where(Function(p) p.IsByRef).Select(Function(p) p.Name).ToList()
         Dim skalari = ulaz.Where(Function(p) Not povratni.Contains(p.Key) AndAlso p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) < 0 AndAlso p.Value IsNot Nothing AndAlso (TypeOf p.Value Is String OrElse p.Value.GetType().IsPrimitive OrElse TypeOf p.Value Is Decimal OrElse TypeOf p.Value Is Guid)).ToList()
@@ -266,6 +269,27 @@ Public Class Store
         SyncLock _lock
             Return NapraviPogled(Kept(firma, porodica, False), porodica, New List(Of KeyValuePair(Of String, Object)) From {New KeyValuePair(Of String, Object)(kolona, vrijednost)}, Nothing)
         End SyncLock
+    End Function
+
+    ''' <summary>The kept services of the price list, with the columns the list shows beside the article's own.</summary>
+    Private Function Usluge(firma As String, kojeStavke As Integer) As DataSet
+        Dim odgovor As New DataSet("FUCjenovnik")
+        SyncLock _lock
+            Dim artikli = Kept(firma, "Artikli", False), konta = Kept(firma, "Konta", False)
+            Dim t = artikli.Tables("tblArtikli").Clone()
+            For Each k In {"CIJENABEZ", "CIJENASA"}
+                t.Columns.Add(k, GetType(Decimal))
+            Next
+            t.Columns.Add("K_OPISKONTA")
+            For Each r In artikli.Tables("tblArtikli").Select("ART_VRSTA = '347'" & If(kojeStavke = 2, "", " AND ART_DANITRAJANJA = " & kojeStavke))
+                Dim n = t.Rows.Add(r.ItemArray)
+                n("CIJENABEZ") = r("ART_MASA") : n("CIJENASA") = r("ART_MASABRUTO")
+                Dim konto = If(konta Is Nothing, Nothing, konta.Tables(0).Select("K_KONTO = '" & Convert.ToString(r("ART_USLUGEPRIHOD")).Replace("'", "''") & "'").FirstOrDefault())
+                If konto IsNot Nothing Then n("K_OPISKONTA") = konto("K_OPISKONTA")
+            Next
+            odgovor.Tables.Add(t)
+        End SyncLock
+        Return odgovor
     End Function
 
     ''' <summary>The ledger's orders: one row per order type, number and year of the kept lines (columns VN ... with the given prefix), with their key LokalniID (type-number-year).</summary>

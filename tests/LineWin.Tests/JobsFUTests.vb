@@ -39,7 +39,7 @@ Public Class JobsFUTests
                        ds.WriteXml(Path.Combine(folder, porodica & ".xml"), XmlWriteMode.IgnoreSchema)
                    End Sub
         pisi("Partneri", "tblPartneri", {"P_SIFRA", "P_NAZIV", "P_TIP", "P_Aktivno"}, {New Object() {"K1", "Kupac d.o.o.", "254", 1}})
-        pisi("Konta", "tblKonta", {"K_KONTO", "K_OPISKONTA", "K_TIPKONTA", "K_Aktivno"}, {New Object() {"2110", "Kupci u zemlji", "152", 1}})
+        pisi("Konta", "tblKonta", {"K_KONTO", "K_OPISKONTA", "K_TIPKONTA", "K_Aktivno"}, {New Object() {"2110", "Kupci u zemlji", "152", 1}, New Object() {"6110", "Prihodi od usluga", Nothing, 1}})
         pisi("ObrJed", "tblObrJed", {"OJ_ID", "OJ_NAZIV", "OJ_Aktivno"}, {New Object() {"1", "Centrala", 1}})
         pisi("Tarife", "tblTarife", {"TAR_BROJ", "TAR_NAZIV", "TAR_POSTO", "TAR_Aktivno"}, {New Object() {"E", "PDV 17%", "17", 1}})
         pisi("GrupeArtikala", "tblArtGrupe", {"AGP_ID", "AGP_NAZIV"}, {New Object() {"1", "Usluge"}})
@@ -114,6 +114,43 @@ Public Class JobsFUTests
                 ponovo.Close()
             Next
         End Using
+    End Sub
+
+    ' The service price list (btnFUCjenovnik): two services with their income account and prices, once one without
+    ' a name (refused with a warning); a new opening of the list shows both with their prices, and the invoices'
+    ' article cache knows them.
+    <Fact>
+    Public Sub ServicePriceListSavesTwoServicesAndWarnsOfAMissingName()
+        classKonta.QueueKonta(1) : classTarife.QueueTarife(1) : classArtikal.QueueArtikli(1)
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim c = Pokreni(Of FUCjenovnikForm)(f, f.rpFU, f.btnFUCjenovnik)
+            For Each usluga In {({"K10", "Konsalting", "100"}), ({"K11", "Obuka", "40"}), ({"K12", "", "10"})}
+                Klik(c.btnNovi)
+                c.txtSifra.Text = usluga(0)
+                c.txtNaziv.Text = usluga(1)
+                c.txtJM.Text = "h"
+                c.LookupTarifa.EditValue = "E"
+                c.ceBezPDV.EditValue = CDec(usluga(2))
+                c.ceSaPDV.EditValue = CDec(usluga(2)) * 1.17D
+                c.txtKontoPrihoda.Text = "6110" : NapustiPolje(c.txtKontoPrihoda)
+                If usluga(1) = "" Then
+                    Assert.Equal(1, ZatvoriPoruke(Sub() Klik(c.btnPrintaj)))
+                Else
+                    Klik(c.btnPrintaj)
+                End If
+            Next
+            Sacekaj(10)
+            c.Close()
+            Dim ponovo = Pokreni(Of FUCjenovnikForm)(f, f.rpFU, f.btnFUCjenovnik)
+            Dim lista = CType(ponovo.GControl.DataSource, DataView).ToTable()
+            Assert.Equal({"K10", "K11"}, lista.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("ART_SIFRA"))).OrderBy(Function(x) x).ToArray())
+            Assert.Equal(100D, CDec(lista.Select("ART_SIFRA = 'K10'")(0)("CIJENABEZ")))
+            Assert.Equal("Prihodi od usluga", lista.Select("ART_SIFRA = 'K11'")(0)("K_OPISKONTA"))
+            ponovo.Close()
+        End Using
+        classArtikal.QueueArtikli(1)
+        Assert.Equal("Obuka", classArtikal.cacheArtikli.Rows.Find("K11")("ART_NAZIV"))
     End Sub
 
 End Class
