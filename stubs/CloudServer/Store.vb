@@ -144,6 +144,10 @@ Public Class Store
         ' The service price list: the kept services (ART_VRSTA 347) with their prices (ART_MASA, ART_MASABRUTO) and their
         ' income account's name; KojeStavke 0 and 1 take those for outgoing or incoming invoices (ART_DANITRAJANJA), 2 all.
         If op.Name = "FUCjenovnik_PopulateGrid" Then Return New Dictionary(Of String, Object) From {{"", Usluge(firma, CInt(ulaz("KojeStavke")))}}
+        ' Incoming invoices (CloudGK UF_Snimi): the header's values and its cost lines are kept (family UF); the list gives
+        ' the headers with their first line, UF_Load one row per line with its header's values.
+        If op.Name = "UF_Snimi" Then Return SnimiUlaznuFakturu(firma, ulaz)
+        If op.Name = "PopulateGridUlazneFaktureZag" OrElse op.Name = "UF_Load" Then Return New Dictionary(Of String, Object) From {{"", Napravi(op.ReturnType, "Result", UlazneFakture(firma, op.Name = "UF_Load", ulaz), vrsta, Nothing)}, {"sMessage", ""}}
         ' The values sent (not the ByRef ones, which come back): scalars filter a read or a delete, and a save of scalars alone keeps them.
         Dim povratni = op.Params.Where(Function(p) p.IsByRef).Select(Function(p) p.Name).ToList()
         Dim skalari = ulaz.Where(Function(p) Not povratni.Contains(p.Key) AndAlso p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) < 0 AndAlso p.Value IsNot Nothing AndAlso (TypeOf p.Value Is String OrElse p.Value.GetType().IsPrimitive OrElse TypeOf p.Value Is Decimal OrElse TypeOf p.Value Is Guid)).ToList()
@@ -288,6 +292,80 @@ Public Class Store
                 If konto IsNot Nothing Then n("K_OPISKONTA") = konto("K_OPISKONTA")
             Next
             odgovor.Tables.Add(t)
+        End SyncLock
+        Return odgovor
+    End Function
+
+    ' The header columns of an incoming invoice and the UF_Snimi values they are kept from.
+    Private Shared ReadOnly UlaznaZaglavlje As Tuple(Of String, String, Type)() = {
+        Tuple.Create("RMZ_DOK", "DokBrojKalk", GetType(String)), Tuple.Create("RMZ_DATDOK", "DatDok", GetType(Date)), Tuple.Create("RMZ_DOKPRATECI", "PomDok", GetType(String)),
+        Tuple.Create("RMZ_PARTNER", "Partner", GetType(String)), Tuple.Create("RMZ_FAKIZNOS", "IznosSAPDV", GetType(Decimal)), Tuple.Create("RMZ_PDVDA", "PDVDa", GetType(Decimal)),
+        Tuple.Create("RMZ_PDVNE", "PDVNe", GetType(Decimal)), Tuple.Create("RMZ_OBRJED", "ObrJed", GetType(String)), Tuple.Create("RMZ_DPO", "DPO", GetType(Date)),
+        Tuple.Create("RMZ_POS_SIFRAOSIGURANJA", "Oznaka", GetType(String)), Tuple.Create("RMZ_NARUDZBA", "Narudzba", GetType(String))}
+
+    Private Shared Function UlaznaZaglavlja() As DataTable
+        Dim z As New DataTable("Zaglavlja")
+        z.Columns.Add("RMZ_ID", GetType(Integer))
+        For Each k In UlaznaZaglavlje
+            z.Columns.Add(k.Item1, k.Item3)
+        Next
+        Return z
+    End Function
+
+    ''' <summary>Keeps an incoming invoice: its header (a new one, ZagID -1, under the next free id) and its cost lines in place of those kept before; gives the header's id.</summary>
+    Private Function SnimiUlaznuFakturu(firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        Dim id = CInt(ulaz("ZagID"))
+        SyncLock _lock
+            Dim ds = Kept(firma, "UF", True)
+            If Not ds.Tables.Contains("Zaglavlja") Then
+                ds.Tables.Add(UlaznaZaglavlja())
+                Dim stavke = CType(ulaz("DSSTA"), DataSet).Tables(0).Clone()
+                stavke.Columns.Add("RMZ_ID", GetType(Integer))
+                ds.Tables.Add(stavke)
+            End If
+            Dim z = ds.Tables("Zaglavlja"), s = ds.Tables(1)
+            If id <= 0 Then id = z.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("RMZ_ID"))).DefaultIfEmpty(0).Max() + 1
+            For Each r In z.Select("RMZ_ID = " & id).Concat(s.Select("RMZ_ID = " & id)).ToList()
+                r.Table.Rows.Remove(r)
+            Next
+            z.Rows.Add({CObj(id)}.Concat(UlaznaZaglavlje.Select(Function(k) ulaz(k.Item2))).ToArray())
+            For Each r As DataRow In CType(ulaz("DSSTA"), DataSet).Tables(0).Rows
+                Dim n = s.Rows.Add(r.ItemArray.Concat({CObj(id)}).ToArray())
+                If CInt(n("RMS_ID")) <= 0 Then n("RMS_ID") = s.Rows.Cast(Of DataRow)().Select(Function(x) CInt(x("RMS_ID"))).Max() + 1
+            Next
+        End SyncLock
+        Return New Dictionary(Of String, Object) From {{"", id}, {"sMessage", ""}}
+    End Function
+
+    ''' <summary>The kept incoming invoices as the list reads them (one row a header, its first line as Sifra) or as UF_Load reads one (one row a line).</summary>
+    Private Function UlazneFakture(firma As String, poStavkama As Boolean, ulaz As Dictionary(Of String, Object)) As DataSet
+        Dim t As New DataTable("Zaglavlja")
+        Dim odgovor As New DataSet("UlazneFakture")
+        odgovor.Tables.Add(t)
+        SyncLock _lock
+            Dim ds = Kept(firma, "UF", False)
+            Dim naziv = Function(porodica As String, kljuc As String, vrijednost As Object, kolona As String)
+                            Dim p = Kept(firma, porodica, False)
+                            Dim r = If(p Is Nothing OrElse p.Tables.Count = 0, Nothing, p.Tables(0).Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x(kljuc)) = Convert.ToString(vrijednost)))
+                            Return If(r Is Nothing, "", Convert.ToString(r(kolona)))
+                        End Function
+            Dim ima = ds IsNot Nothing AndAlso ds.Tables.Contains("Zaglavlja")
+            t.Merge(UlaznaZaglavlja())
+            For Each k In If(poStavkama, {"P_NAZIV", "OJ_NAZIV", "RMS_ID", "RMS_SIFRA", "ART_NAZIV", "RMS_ULAZ", "RMS_ULAZVPV"}, {"PARTNERNAZIV", "OBRJEDNAZIV", "Sifra", "RMZ_DDC", "DOCFLAG"})
+                t.Columns.Add(k, If(k = "RMS_ULAZ" OrElse k = "RMS_ULAZVPV", GetType(Decimal), If(k = "RMS_ID" OrElse k = "DOCFLAG", GetType(Integer), GetType(String))))
+            Next
+            For Each z As DataRow In If(ima, ds.Tables("Zaglavlja").Rows.Cast(Of DataRow)().ToArray(), {})
+                If poStavkama AndAlso CInt(z("RMZ_ID")) <> CInt(ulaz("ZagID")) Then Continue For
+                Dim stavke = ds.Tables(1).Select("RMZ_ID = " & CInt(z("RMZ_ID")))
+                Dim prvi = z.ItemArray.Concat({CObj(naziv("Partneri", "P_SIFRA", z("RMZ_PARTNER"), "P_NAZIV")), naziv("ObrJed", "OJ_ID", z("RMZ_OBRJED"), "OJ_NAZIV")}).ToArray()
+                If Not poStavkama Then
+                    t.Rows.Add(prvi.Concat({If(stavke.Length = 0, DBNull.Value, stavke(0)("SIFRA")), "", CObj(0)}).ToArray())
+                    Continue For
+                End If
+                For Each s In stavke
+                    t.Rows.Add(prvi.Concat({s("RMS_ID"), s("SIFRA"), s("NAZIV"), s("KOL"), s("IZNOS")}).ToArray())
+                Next
+            Next
         End SyncLock
         Return odgovor
     End Function

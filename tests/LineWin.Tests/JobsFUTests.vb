@@ -22,13 +22,13 @@ Public Class JobsFUTests
         server.Stop()
     End Sub
 
-    ' What the service invoices start from: a buyer, the buyers' account, a unit and two services of the price
-    ' list, written as the server's seed (rows only).
+    ' What the jobs start from: a buyer and a supplier, the buyers' and the income account, a unit, two services of
+    ' the price list in their group and the company's supplier account, written as the server's seed (rows only).
     Private Shared Function Podaci() As String
         Dim folder = Path.Combine(Path.GetTempPath(), "JobsFU_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         Dim pisi = Sub(porodica As String, tabela As String, kolone As String(), redovi As Object()())
-                       Dim ds As New DataSet(porodica)
+                       Dim ds As New DataSet(Path.GetFileName(porodica))
                        Dim t = ds.Tables.Add(tabela)
                        For Each k In kolone
                            t.Columns.Add(k)
@@ -38,13 +38,15 @@ Public Class JobsFUTests
                        Next
                        ds.WriteXml(Path.Combine(folder, porodica & ".xml"), XmlWriteMode.IgnoreSchema)
                    End Sub
-        pisi("Partneri", "tblPartneri", {"P_SIFRA", "P_NAZIV", "P_TIP", "P_Aktivno"}, {New Object() {"K1", "Kupac d.o.o.", "254", 1}})
+        pisi("Partneri", "tblPartneri", {"P_SIFRA", "P_NAZIV", "P_TIP", "P_Aktivno"}, {New Object() {"K1", "Kupac d.o.o.", "254", 1}, New Object() {"D1", "Dobavljac d.o.o.", "254", 1}})
         pisi("Konta", "tblKonta", {"K_KONTO", "K_OPISKONTA", "K_TIPKONTA", "K_Aktivno"}, {New Object() {"2110", "Kupci u zemlji", "152", 1}, New Object() {"6110", "Prihodi od usluga", Nothing, 1}})
         pisi("ObrJed", "tblObrJed", {"OJ_ID", "OJ_NAZIV", "OJ_Aktivno"}, {New Object() {"1", "Centrala", 1}})
         pisi("Tarife", "tblTarife", {"TAR_BROJ", "TAR_NAZIV", "TAR_POSTO", "TAR_Aktivno"}, {New Object() {"E", "PDV 17%", "17", 1}})
         pisi("GrupeArtikala", "tblArtGrupe", {"AGP_ID", "AGP_NAZIV"}, {New Object() {"1", "Usluge"}})
         pisi("Artikli", "tblArtikli", {"ART_SIFRA", "ART_NAZIV", "ART_JM", "ART_GRUPA", "ART_TARIFA", "ART_MASA", "ART_MASABRUTO"},
              {New Object() {"U1", "Servis racunara", "h", "1", "E", "50", "58.5"}, New Object() {"U2", "Odrzavanje mreze", "h", "1", "E", "30", "35.1"}})
+        Directory.CreateDirectory(Path.Combine(folder, DemoFirma))
+        pisi(Path.Combine(DemoFirma, "MojaFirma"), "MojaFirma", {"FirmaIme", "DomVal", "KontoDobavljacBHPravno"}, {New Object() {"Demo d.o.o.", "KM", "4320"}})
         Return folder
     End Function
 
@@ -151,6 +153,47 @@ Public Class JobsFUTests
         End Using
         classArtikal.QueueArtikli(1)
         Assert.Equal("Obuka", classArtikal.cacheArtikli.Rows.Find("K11")("ART_NAZIV"))
+    End Sub
+
+    ' An incoming invoice (btnUlazneFakture) of a supplier with two cost lines on a cost centre, once saved without
+    ' its supplier (refused with a warning); a new opening of the list shows it, and opening it reads both lines.
+    ' The supplier account comes from the company's record (MojaFirma, seeded), as the screen takes it.
+    <Fact>
+    Public Sub IncomingInvoiceSavesTwoCostLinesAndWarnsOfAMissingSupplier()
+        classPartneri.QueuePartneri(1) : classObrJed.QueueObrJed(1) : classArtikliKategorije.QueueGrupeArtikala(1) : classArtikal.QueueArtikli(1)
+        classDrzaveKantoniOpcine.QueueDrzave(1) : classDrzaveKantoniOpcine.QueueKantoni(1) : classDrzaveKantoniOpcine.QueueGradovi(1)
+        OsvjeziMojaFirma(gFirmaGUID)
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim u = Pokreni(Of UlazneFaktureForm)(f, f.rpFU, f.btnUlazneFakture)
+            Klik(u.btnNovi)
+            u.txtBrojRacuna.Text = "UR-77"
+            u.deDatum.EditValue = Today
+            Unesi(u.txtObrJed, "1")
+            u.ceIznosSaPDV.EditValue = 234D
+            u.cePDVDa.EditValue = 34D
+            For Each trosak In {({"U1", "120"}), ({"U2", "80"})}
+                Unesi(u.txtSifra, trosak(0))
+                u.ceKolicina.EditValue = 1D
+                u.ceIznosTroska.EditValue = CDec(trosak(1))
+                Klik(u.btnSniniSta)
+            Next
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(u.btnSnimi)))
+            Unesi(u.txtDobavljac, "D1")
+            Assert.Equal("4320", u.lblKontoPartnera.Text)
+            Klik(u.btnSnimi)
+            u.Close()
+
+            Dim ponovo = Pokreni(Of UlazneFaktureForm)(f, f.rpFU, f.btnUlazneFakture)
+            Assert.True(SacekajDok(Function() ponovo.GView.RowCount = 1))
+            Assert.Equal("UR-77", ponovo.GView.GetRowCellValue(0, "RMZ_DOKPRATECI"))
+            Assert.Equal("Dobavljac d.o.o.", ponovo.GView.GetRowCellValue(0, "PARTNERNAZIV"))
+            Klik(ponovo.btnIzmjeni)
+            Assert.Equal({"U1", "U2"}, Enumerable.Range(0, ponovo.GVSta.RowCount).Select(Function(i) CStr(ponovo.GVSta.GetRowCellValue(i, ponovo.colRMS_SIFRA))).ToArray())
+            Assert.Equal(200D, Enumerable.Range(0, ponovo.GVSta.RowCount).Sum(Function(i) CDec(ponovo.GVSta.GetRowCellValue(i, ponovo.colRMS_ULAZVPV))))
+            Assert.Equal("Dobavljac d.o.o.", ponovo.lbnDobavljac.Text)
+            ponovo.Close()
+        End Using
     End Sub
 
 End Class
