@@ -220,12 +220,11 @@ Partial Public Class FUFaktureForm
 
         If isNew Then
             dtZag.Rows.Add(clZag.DodajDataRow(clZag, dtZag.NewRow))
-            GCZag.RefreshDataSource()
-            GVZag.FocusedRowHandle = GVZag.LocateByValue(0, colID, zagID)
         Else
             clZag.IzmjeniDataRow(clZag, GVZag.GetDataRow(myFazRowIndex))
-            GCZag.RefreshDataSource()
         End If
+        GCZag.RefreshDataSource()
+        If isNew Then GVZag.FocusedRowHandle = GVZag.LocateByValue(0, colID, zagID)
         Return True
     End Function
 
@@ -267,12 +266,8 @@ Partial Public Class FUFaktureForm
         ButtonsEnabled()
     End Sub
 
-    Private Sub btnNovoZaglavlje_Click(sender As Object, e As EventArgs) Handles btnNovoZaglavlje.Click
-        NovoZaglavlje()
-    End Sub
-
-    Private Sub btnIzmjeniZaglavlje_Click(sender As Object, e As EventArgs) Handles btnIzmjeniZaglavlje.Click
-        IzmjeniZaglavlje()
+    Private Sub btnNovoIzmjeniZaglavlje_Click(sender As Object, e As EventArgs) Handles btnNovoZaglavlje.Click, btnIzmjeniZaglavlje.Click
+        If sender Is btnNovoZaglavlje Then NovoZaglavlje() Else IzmjeniZaglavlje()
     End Sub
 
     Private Sub btnSnimiZag_Click(sender As Object, e As EventArgs) Handles btnSnimiZag.Click
@@ -286,20 +281,14 @@ Partial Public Class FUFaktureForm
         IzmjeniStavku(True)
     End Sub
 
-    Private Sub GCZag_DoubleClick(sender As Object, e As EventArgs) Handles GCZag.DoubleClick
-        If FaktureForm.KliknutRed(GVZag, GCZag) Then IzmjeniZaglavlje()
+    Private Sub GCZagGCSta_DoubleClick(sender As Object, e As EventArgs) Handles GCZag.DoubleClick, GCSta.DoubleClick
+        If sender Is GCZag AndAlso FaktureForm.KliknutRed(GVZag, GCZag) Then IzmjeniZaglavlje()
+        If sender Is GCSta AndAlso FaktureForm.KliknutRed(GVSta, GCSta) Then IzmjeniStavku(True)
     End Sub
 
-    Private Sub GCSta_DoubleClick(sender As Object, e As EventArgs) Handles GCSta.DoubleClick
-        If FaktureForm.KliknutRed(GVSta, GCSta) Then IzmjeniStavku(True)
-    End Sub
-
-    Private Sub GVZag_KeyDown(sender As Object, e As KeyEventArgs) Handles GVZag.KeyDown
-        If e.KeyCode = Keys.Enter Then IzmjeniZaglavlje()
-    End Sub
-
-    Private Sub GVSta_KeyDown(sender As Object, e As KeyEventArgs) Handles GVSta.KeyDown
-        If e.KeyCode = Keys.Enter Then IzmjeniStavku(True)
+    Private Sub GVZagGVSta_KeyDown(sender As Object, e As KeyEventArgs) Handles GVZag.KeyDown, GVSta.KeyDown
+        If e.KeyCode <> Keys.Enter Then Exit Sub
+        If sender Is GVZag Then IzmjeniZaglavlje() Else IzmjeniStavku(True)
     End Sub
 
     Private Sub GVZagGVSta_MouseDown(sender As Object, e As MouseEventArgs) Handles GVZag.MouseDown, GVSta.MouseDown
@@ -338,12 +327,8 @@ Partial Public Class FUFaktureForm
         End Using
     End Sub
 
-    Private Sub btnNovaFakturaIzPomocnih_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnNovaFakturaIzPomocnih.ItemClick
-        PomocniDokumenti(True)
-    End Sub
-
-    Private Sub btnServisiFakturaIzPomocnih_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnServisiFakturaIzPomocnih.ItemClick
-        PomocniDokumenti(False)
+    Private Sub btnIzPomocnih_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnNovaFakturaIzPomocnih.ItemClick, btnServisiFakturaIzPomocnih.ItemClick
+        PomocniDokumenti(e.Item Is btnNovaFakturaIzPomocnih)
     End Sub
 #End Region
 
