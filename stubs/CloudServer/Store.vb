@@ -148,6 +148,8 @@ Public Class Store
         ' the headers with their first line, UF_Load one row per line with its header's values.
         If op.Name = "UF_Snimi" Then Return SnimiUlaznuFakturu(firma, ulaz)
         If op.Name = "PopulateGridUlazneFaktureZag" OrElse op.Name = "UF_Load" Then Return New Dictionary(Of String, Object) From {{"", Napravi(op.ReturnType, "Result", UlazneFakture(firma, op.Name = "UF_Load", ulaz), vrsta, Nothing)}, {"sMessage", ""}}
+        ' A service invoice's print data (PrintFaktura_FU): its kept header and lines, one row a line, under the names the report reads.
+        If op.Name = "PrintFaktura_FU" Then Return New Dictionary(Of String, Object) From {{"", IspisFakture(firma, CInt(ulaz("FazID")))}}
         ' The values sent (not the ByRef ones, which come back): scalars filter a read or a delete, and a save of scalars alone keeps them.
         Dim povratni = op.Params.Where(Function(p) p.IsByRef).Select(Function(p) p.Name).ToList()
         Dim skalari = ulaz.Where(Function(p) Not povratni.Contains(p.Key) AndAlso p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) < 0 AndAlso p.Value IsNot Nothing AndAlso (TypeOf p.Value Is String OrElse p.Value.GetType().IsPrimitive OrElse TypeOf p.Value Is Decimal OrElse TypeOf p.Value Is Guid)).ToList()
@@ -365,6 +367,51 @@ Public Class Store
                 For Each s In stavke
                     t.Rows.Add(prvi.Concat({s("RMS_ID"), s("SIFRA"), s("NAZIV"), s("KOL"), s("IZNOS")}).ToArray())
                 Next
+            Next
+        End SyncLock
+        Return odgovor
+    End Function
+
+    ' The print columns of an invoice and the kept header (RMZag) or line (RMSta) column each is read from; numbers and dates typed.
+    Private Shared ReadOnly IspisKolone As String()() = {
+        ({"DOK", "RMZ_DOK"}), ({"DATDOK", "RMZ_DATDOK"}), ({"DPO", "RMZ_DPO"}), ({"VALUTA", "RMZ_VALUTA"}), ({"NAPOMENA", "RMZ_NAPOMENA"}), ({"KONTO", "RMZ_SKLADISTE"}),
+        ({"FISKLANI_ISJECAK", "RMZ_BF"}), ({"PARTNER_SIFRA", "RMZ_PARTNER"}), ({"PARTNER_NAZIV", "PARTNERNAZIV"}), ({"PRIMALAC_OPIS", "RMZ_PRIMALACOPIS"}), ({"OTPREMNICE", "RMZ_DOKPRATECI"}),
+        ({"DATUM_OTPREME", "RMZ_DATDOKPRATECI"}), ({"OZNAKA", "RMZ_POS_SIFRAOSIGURANJA"}), ({"VOZAC", "RMZ_VOZAC"}), ({"NARUDZBA_BROJ", "RMZ_NARUDZBA"}), ({"NARUDZBA_DATUM", "RMZ_DATNARUDZBE"}),
+        ({"ARTIKAL_SIFRA", "RMS_SIFRA"}), ({"ARTIKAL_NAZIV", "ART_NAZIV"}), ({"ARTIKAL_JM", "ART_JM"}), ({"ARTIKAL_KAT", "ART_KATBR"}), ({"ARTIKAL_GRUPA", "AGP_NAZIV"}), ({"PAKOVANJE", "ART_PAKOVANJE"}),
+        ({"KOL", "RMS_IZLAZ"}), ({"CIJENABEZ", "RMS_VPC"}), ({"CIJENASA", "RMS_MPC"}), ({"POPUST", "RMS_POPUSTV"}), ({"POPUSTPOS", "RMS_POPUSTPOS"}), ({"POPUSTPOSRACUNICA", "RMS_POPUSTRACUNICA"}),
+        ({"POPUSTOPIS", "RMS_POPUSTOPIS"}), ({"RMS_TARIFA", "RMS_TARIFA"}), ({"POREZPOS", "RMS_POREZPOS"}), ({"RMS_POREZPOS", "RMS_POREZPOS"}), ({"POREZ", "RMS_POREZ"}), ({"POREZ_PRECIZNI", "RMS_IZLAZPOREZV"}),
+        ({"OSNOVICA", "RMS_IZLAZVPV"}), ({"IZNOSBEZ", "RMS_IZLAZVPV"}), ({"IZNOSSA", "RMS_IZLAZMPV"}), ({"DODATNIOPIS", "RMS_DODATNIOPIS"}), ({"SERBR", "RMS_SERBR"}), ({"GARANCIJA", "RMS_GARANCIJA"}),
+        ({"ROKTRAJANJA", "RMS_ROK"}), ({"CIJENAPOPUSTBEZ", ""}), ({"CIJENAPOPUSTSA", ""}), ({"POPUST_IZNOS", ""}), ({"UPLATA", ""}), ({"MASA", ""}), ({"MASABRUTO", ""}), ({"ZAPREMINA", ""}),
+        ({"TROSARINA", ""}), ({"TROSARINAIZNOS", ""}), ({"PRELEVMAN", ""}), ({"BEZTROSARINE", ""}), ({"RBR", ""}), ({"KO", ""}), ({"JUZER", ""}), ({"UGOVOR", ""}), ({"UG_DATUMUGOVORA", ""}),
+        ({"NACINPLACANJA", ""}), ({"MJESTOIZDAVANJA", ""}), ({"ARTIKAL_BARKOD", ""}), ({"PARTNER_GRAD", ""}), ({"PARTNER_KANTON", ""}), ({"PARTNER_ZIP", ""}), ({"PARTNER_ULICA", ""}),
+        ({"PARTNER_TEL", ""}), ({"PARTNER_JMB", ""}), ({"PARTNER_DRZAVA", ""}), ({"PNB", ""}), ({"KOMERCIJALIST_NAZIV", ""}), ({"ISPORUKA", ""})}
+
+    ''' <summary>The print data of a kept invoice: table Faktura, one row a line with its header's values (the discounted unit prices and the discount from the line's amounts), and its payment methods (NP).</summary>
+    Private Function IspisFakture(firma As String, fazID As Integer) As DataSet
+        Dim odgovor As New DataSet("RMIzvjestaji1")
+        Dim t = odgovor.Tables.Add("Faktura")
+        Dim brojevi = {"KOL", "CIJENABEZ", "CIJENASA", "POPUST", "POPUSTPOS", "POREZPOS", "RMS_POREZPOS", "POREZ", "POREZ_PRECIZNI", "OSNOVICA", "IZNOSBEZ", "IZNOSSA", "CIJENAPOPUSTBEZ", "CIJENAPOPUSTSA",
+                       "POPUST_IZNOS", "UPLATA", "MASA", "MASABRUTO", "ZAPREMINA", "TROSARINA", "TROSARINAIZNOS", "PRELEVMAN", "BEZTROSARINE", "PAKOVANJE"}
+        For Each k In IspisKolone
+            t.Columns.Add(k(0), If(brojevi.Contains(k(0)), GetType(Decimal), If({"DATDOK", "DPO", "DATUM_OTPREME", "NARUDZBA_DATUM", "UG_DATUMUGOVORA"}.Contains(k(0)), GetType(Date), If(k(0) = "KONTO" OrElse k(0) = "RBR", GetType(Integer), GetType(String)))))
+        Next
+        odgovor.Tables.Add("NP").Columns.Add("NP_NAZIV")
+        SyncLock _lock
+            Dim z = Kept(firma, "RMZag", False).Tables(0).Select("RMZ_ID = " & fazID).FirstOrDefault()
+            If z Is Nothing Then Return odgovor
+            For Each s In Kept(firma, "RMSta", False).Tables(0).Select("RMZ_ID = " & fazID)
+                Dim red = t.NewRow()
+                For Each k In IspisKolone.Where(Function(x) x(1) <> "")
+                    Dim izvor = If(z.Table.Columns.Contains(k(1)), z(k(1)), If(s.Table.Columns.Contains(k(1)), s(k(1)), DBNull.Value))
+                    red(k(0)) = If(IsDBNull(izvor) OrElse (TypeOf izvor Is Date AndAlso CDate(izvor) = Date.MinValue), If(brojevi.Contains(k(0)), CObj(0D), If(t.Columns(k(0)).DataType Is GetType(String), CObj(""), DBNull.Value)), izvor)
+                Next
+                For Each k In brojevi.Where(Function(x) IsDBNull(red(x)))
+                    red(k) = 0D
+                Next
+                red("RBR") = t.Rows.Count + 1
+                If CDec(red("KOL")) <> 0 Then red("CIJENAPOPUSTBEZ") = CDec(red("IZNOSBEZ")) / CDec(red("KOL")) : red("CIJENAPOPUSTSA") = CDec(red("IZNOSSA")) / CDec(red("KOL"))
+                red("POPUST_IZNOS") = CDec(red("CIJENABEZ")) * CDec(red("KOL")) - CDec(red("IZNOSBEZ"))
+                t.Rows.Add(red)
             Next
         End SyncLock
         Return odgovor

@@ -22,8 +22,9 @@ Public Class JobsFUTests
         server.Stop()
     End Sub
 
-    ' What the jobs start from: a buyer and a supplier, the buyers' and the income account, a unit, two services of
-    ' the price list in their group and the company's supplier account, written as the server's seed (rows only).
+    ' What the jobs start from: warehouse 1 (the one the service invoices use), a buyer and a supplier, the buyers'
+    ' and the income account, a unit, two services of the price list in their group and the company's currency and
+    ' supplier account, written as the server's seed (rows only).
     Private Shared Function Podaci() As String
         Dim folder = Path.Combine(Path.GetTempPath(), "JobsFU_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
@@ -42,6 +43,7 @@ Public Class JobsFUTests
         pisi("Konta", "tblKonta", {"K_KONTO", "K_OPISKONTA", "K_TIPKONTA", "K_Aktivno"}, {New Object() {"2110", "Kupci u zemlji", "152", 1}, New Object() {"6110", "Prihodi od usluga", Nothing, 1}})
         pisi("ObrJed", "tblObrJed", {"OJ_ID", "OJ_NAZIV", "OJ_Aktivno"}, {New Object() {"1", "Centrala", 1}})
         pisi("Tarife", "tblTarife", {"TAR_BROJ", "TAR_NAZIV", "TAR_POSTO", "TAR_Aktivno"}, {New Object() {"E", "PDV 17%", "17", 1}})
+        pisi("Sklad", "tblSklad", {"SKL_ID", "SKL_NAZIV", "SKL_VRSTA_SKLADISTA", "SKL_AKTIVNO"}, {New Object() {1, "Usluge", 1, 1}})
         pisi("GrupeArtikala", "tblArtGrupe", {"AGP_ID", "AGP_NAZIV"}, {New Object() {"1", "Usluge"}})
         pisi("Artikli", "tblArtikli", {"ART_SIFRA", "ART_NAZIV", "ART_JM", "ART_GRUPA", "ART_TARIFA", "ART_MASA", "ART_MASABRUTO"},
              {New Object() {"U1", "Servis racunara", "h", "1", "E", "50", "58.5"}, New Object() {"U2", "Odrzavanje mreze", "h", "1", "E", "30", "35.1"}})
@@ -71,12 +73,13 @@ Public Class JobsFUTests
 
     ' An invoice (btnFaktureUsluga) and a pro-forma (btnPredracuniUsluga) of services: the same screen, the kind
     ' of document differs. Each takes a header (once refused without its buyer) and two service lines; a new
-    ' opening of the screen lists only the documents of its kind, with their lines, and the print opens for the
-    ' focused one.
+    ' opening of the screen lists only the documents of its kind, with their lines, and the print dialog opens for
+    ' the focused one and its Print shows the preview.
     <Fact>
     Public Sub ServiceInvoiceAndProFormaSaveTwoLinesWarnOfAMissingBuyerAndPrint()
         classPartneri.QueuePartneri(1) : classKonta.QueueKonta(1) : classObrJed.QueueObrJed(1)
         classTarife.QueueTarife(1) : classArtikliKategorije.QueueGrupeArtikala(1) : classArtikal.QueueArtikli(1)
+        classSklad.QueueSklad(1) : OsvjeziMojaFirma(gFirmaGUID)
         Using f As New MainForm
             Dim h = f.Handle
             For Each par In {Tuple.Create(CObj(f.btnFaktureUsluga), "F-1", LR(1490)), Tuple.Create(CObj(f.btnPredracuniUsluga), "P-1", LR(1492))}
@@ -112,7 +115,11 @@ Public Class JobsFUTests
                 Klik(ponovo.btnPrint)
                 Dim print = Application.OpenForms.OfType(Of FakturePrintForm)().Single()
                 Assert.Equal(CInt(ponovo.GVZag.GetFocusedRowCellValue(ponovo.colID)), print.myFazID)
-                print.Close()
+                Dim prije = Application.OpenForms.Cast(Of Form)().ToList()
+                Klik(print.btnPrint)
+                Dim pregled = Application.OpenForms.Cast(Of Form)().Except(prije).Single()
+                pregled.Close()
+                If Not print.IsDisposed Then print.Close()
                 ponovo.Close()
             Next
         End Using
