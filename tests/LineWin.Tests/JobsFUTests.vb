@@ -103,7 +103,8 @@ Public Class JobsFUTests
                     NapustiPolje(s.ceKolicina)
                     Klik(s.btnSnimiSta)
                 Next
-                Sacekaj(10)
+                Dim id = CInt(s.GVZag.GetFocusedRowCellValue(s.colID))
+                Assert.True(SacekajDok(Function() classRMSta.PopulateGridStaFakt(id).Rows.Count = 2))
                 s.Close()
 
                 Dim ponovo = Pokreni(Of FUFaktureForm)(f, f.rpFU, par.Item1)
