@@ -332,4 +332,41 @@ Partial Public Class FUFaktureForm
     End Sub
 #End Region
 
+#Region "Dokumenti"
+    ' The icon (DOCFLAG) the header grid shows for an attached document of this extension; any other is 5.
+    Private Shared ReadOnly DocFlagPoEkstenziji As New Dictionary(Of String, Short)(StringComparer.OrdinalIgnoreCase) From {
+        {".doc", 6}, {".docx", 6}, {".xls", 2}, {".xlsx", 2}, {".pdf", 4}, {".jpg", 3}, {".png", 3}, {".zip", 7}, {".rar", 7}}
+
+    ''' <summary>Shows a document attached to the header row red: its icon and its link ("folder/name").</summary>
+    Private Sub OznaciDokument(ByVal red As Integer, ByVal dokument As String)
+        Dim flag As Short = 5
+        DocFlagPoEkstenziji.TryGetValue(IO.Path.GetExtension(dokument), flag)
+        GVZag.SetRowCellValue(red, col_DOCFLAG, flag)
+        GVZag.SetRowCellValue(red, colRMZ_DDC, dokument)
+    End Sub
+
+    ''' <summary>Attaches a file to the focused invoice through the document manager (kind 2, as FaktureForm does); the first file chosen is shown.</summary>
+    Private Sub cm_new_Click(sender As Object, e As EventArgs) Handles cm_new.Click
+        If GVZag.FocusedRowHandle < 0 Then Exit Sub
+        Dim naslov As String = LR(80, -1) & ": " & GVZag.GetFocusedRowCellValue(colDOK) & " (" & GVZag.GetFocusedRowCellValue(colDATDOK) & ")"
+        Dim dokument As String = classDocumentManager.Browse(2, CInt(GVZag.GetFocusedRowCellValue(colID)), naslov)
+        If String.IsNullOrWhiteSpace(dokument) OrElse dokument.StartsWith("ERROR:") Then Exit Sub
+        OznaciDokument(GVZag.FocusedRowHandle, dokument.Split("|"c)(0))
+    End Sub
+
+    ''' <summary>Attaches a document already uploaded to the temporary folder (DocManUploadTempForm); it comes back through UploadIztempCallback.</summary>
+    Private Sub cm_newTemp_Click(sender As Object, e As EventArgs) Handles cm_newTemp.Click
+        If GVZag.FocusedRowHandle < 0 Then Exit Sub
+        Dim opis As String = "D: " & GVZag.GetFocusedRowCellValue(colDOK) & " " & GVZag.GetFocusedRowCellValue(colDATDOK) & " (" & GVZag.GetFocusedRowCellValue(colKUPACID) & ")"
+        Using frm As New DocManUploadTempForm With {.NoviOpis = opis, .Vrsta = 2, .DocID = CInt(GVZag.GetFocusedRowCellValue(colID)), .SetDocCallback = AddressOf UploadIztempCallback}
+            frm.ShowDialog(Me)
+        End Using
+    End Sub
+
+    Friend Sub UploadIztempCallback(ByVal zaID As String, ByVal NoviDoc As String)
+        Dim red As Integer = GVZag.LocateByValue(0, colID, CInt(zaID))
+        If red >= 0 Then OznaciDokument(red, NoviDoc)
+    End Sub
+#End Region
+
 End Class
