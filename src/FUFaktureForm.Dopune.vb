@@ -1,4 +1,5 @@
-' Members of FUFaktureForm that its callers use but none of its pieces declares.
+' Members of FUFaktureForm that its callers and its own pieces use but none of its pieces declares (its Load, the
+' header's new/edit/save/load, the line's edit), and the handlers of its events.
 
 Partial Public Class FUFaktureForm
 
