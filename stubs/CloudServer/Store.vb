@@ -130,6 +130,26 @@ Public Class Store
                 Case "GKPrometSvega" : Return Promet(firma, CInt(ulaz("iVrsta")))
             End Select
         End If
+        ' A goods document's header (SaveZag's clZag) and line (SaveSta's clSta) are kept as rows of RMZag and RMSta;
+        ' the invoices' reads give back the headers of one kind (VD), the lines of one header (ZagID), one header or line (Niz).
+        If ulaz.ContainsKey("clZag") OrElse ulaz.ContainsKey("clSta") Then Return SnimiDokument(firma, op, If(ulaz.ContainsKey("clZag"), ulaz("clZag"), ulaz("clSta")), If(ulaz.ContainsKey("clZag"), "RMZag", "RMSta"))
+        Dim citanje As String() = Nothing
+        Select Case op.Name
+            Case "PopulateGridFaktZagByte" : citanje = {"RMZag", "RMZ_VD", "VD"}
+            Case "PopulateGridFaktSta" : citanje = {"RMSta", "RMZ_ID", "ZagID"}
+            Case "LoadZag" : If op.Contract = "ICloudRM" Then citanje = {"RMZag", "RMZ_ID", "Niz"}
+            Case "LoadSta" : If op.Contract = "ICloudRM" Then citanje = {"RMSta", "RMS_ID", "Niz"}
+        End Select
+        If citanje IsNot Nothing Then Return New Dictionary(Of String, Object) From {{"", Napravi(op.ReturnType, "Result", Dokumenti(firma, citanje(0), citanje(1), ulaz(citanje(2))), vrsta, Nothing)}, {"sMessage", ""}}
+        ' The service price list: the kept services (ART_VRSTA 347) with their prices (ART_MASA, ART_MASABRUTO) and their
+        ' income account's name; KojeStavke 0 and 1 take those for outgoing or incoming invoices (ART_DANITRAJANJA), 2 all.
+        If op.Name = "FUCjenovnik_PopulateGrid" Then Return New Dictionary(Of String, Object) From {{"", Usluge(firma, CInt(ulaz("KojeStavke")))}}
+        ' Incoming invoices (CloudGK UF_Snimi): the header's values and its cost lines are kept (family UF); the list gives
+        ' the headers with their first line, UF_Load one row per line with its header's values.
+        If op.Name = "UF_Snimi" Then Return SnimiUlaznuFakturu(firma, ulaz)
+        If op.Name = "PopulateGridUlazneFaktureZag" OrElse op.Name = "UF_Load" Then Return New Dictionary(Of String, Object) From {{"", Napravi(op.ReturnType, "Result", UlazneFakture(firma, op.Name = "UF_Load", ulaz), vrsta, Nothing)}, {"sMessage", ""}}
+        ' A service invoice's print data (PrintFaktura_FU): its kept header and lines, one row a line, under the names the report reads.
+        If op.Name = "PrintFaktura_FU" Then Return New Dictionary(Of String, Object) From {{"", IspisFakture(firma, CInt(ulaz("FazID")))}}
         ' The values sent (not the ByRef ones, which come back): scalars filter a read or a delete, and a save of scalars alone keeps them.
         Dim povratni = op.Params.Where(Function(p) p.IsByRef).Select(Function(p) p.Name).ToList()
         Dim skalari = ulaz.Where(Function(p) Not povratni.Contains(p.Key) AndAlso p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) < 0 AndAlso p.Value IsNot Nothing AndAlso (TypeOf p.Value Is String OrElse p.Value.GetType().IsPrimitive OrElse TypeOf p.Value Is Decimal OrElse TypeOf p.Value Is Guid)).ToList()
@@ -221,6 +241,180 @@ Public Class Store
             Next
         End SyncLock
         Return izlaz
+    End Function
+
+    ''' <summary>Keeps a document's header or line object as one row, its columns named as the grids read them (P01_RMZ_ID as RMZ_ID); a new one (id 0 or less) gets the next free id; the answer gives the old and the new id.</summary>
+    Private Function SnimiDokument(firma As String, op As Operacija, o As Object, porodica As String) As Dictionary(Of String, Object)
+        Dim svojstva = o.GetType().GetProperties().Where(Function(p) p.GetIndexParameters().Length = 0 AndAlso (p.PropertyType.IsPrimitive OrElse {GetType(String), GetType(Decimal), GetType(Date), GetType(Guid)}.Contains(p.PropertyType))).ToList()
+        Dim t As New DataTable("tbl" & porodica)
+        For Each p In svojstva
+            Dim ime = p.Name.Substring(p.Name.IndexOf("_"c) + 1)
+            If Not t.Columns.Contains(ime) Then t.Columns.Add(ime, p.PropertyType)
+        Next
+        Dim red = t.NewRow()
+        For Each p In svojstva
+            red(p.Name.Substring(p.Name.IndexOf("_"c) + 1)) = If(p.GetValue(o), DBNull.Value)
+        Next
+        t.Rows.Add(red)
+        Dim stari = t.Rows(0)(0), novi As Object
+        SyncLock _lock
+            Dim ds = Kept(firma, porodica, True)
+            Dim brojac = Math.Max(If(_brojaci.ContainsKey(firma & "|" & porodica), _brojaci(firma & "|" & porodica), 0), NajveciId(ds))
+            novi = Spoji(ds, t, brojac, New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase))
+            _brojaci(firma & "|" & porodica) = brojac
+        End SyncLock
+        Dim odgovor = Activator.CreateInstance(op.ReturnType)
+        op.ReturnType.GetField("newID").SetValue(odgovor, CInt(novi))
+        op.ReturnType.GetField("oldID").SetValue(odgovor, CInt(stari))
+        op.ReturnType.GetField("sOdgovor").SetValue(odgovor, "")
+        Return New Dictionary(Of String, Object) From {{"", odgovor}}
+    End Function
+
+    ''' <summary>The kept rows of a document family whose column kolona holds the value sent.</summary>
+    Private Function Dokumenti(firma As String, porodica As String, kolona As String, vrijednost As Object) As DataSet
+        SyncLock _lock
+            Return NapraviPogled(Kept(firma, porodica, False), porodica, New List(Of KeyValuePair(Of String, Object)) From {New KeyValuePair(Of String, Object)(kolona, vrijednost)}, Nothing)
+        End SyncLock
+    End Function
+
+    ''' <summary>The kept services of the price list, with the columns the list shows beside the article's own.</summary>
+    Private Function Usluge(firma As String, kojeStavke As Integer) As DataSet
+        Dim odgovor As New DataSet("FUCjenovnik")
+        SyncLock _lock
+            Dim artikli = Kept(firma, "Artikli", False), konta = Kept(firma, "Konta", False)
+            Dim t = artikli.Tables("tblArtikli").Clone()
+            For Each k In {"CIJENABEZ", "CIJENASA"}
+                t.Columns.Add(k, GetType(Decimal))
+            Next
+            t.Columns.Add("K_OPISKONTA")
+            For Each r In artikli.Tables("tblArtikli").Select("ART_VRSTA = '347'" & If(kojeStavke = 2, "", " AND ART_DANITRAJANJA = " & kojeStavke))
+                Dim n = t.Rows.Add(r.ItemArray)
+                n("CIJENABEZ") = r("ART_MASA") : n("CIJENASA") = r("ART_MASABRUTO")
+                Dim konto = If(konta Is Nothing, Nothing, konta.Tables(0).Select("K_KONTO = '" & Convert.ToString(r("ART_USLUGEPRIHOD")).Replace("'", "''") & "'").FirstOrDefault())
+                If konto IsNot Nothing Then n("K_OPISKONTA") = konto("K_OPISKONTA")
+            Next
+            odgovor.Tables.Add(t)
+        End SyncLock
+        Return odgovor
+    End Function
+
+    ' The header columns of an incoming invoice and the UF_Snimi values they are kept from.
+    Private Shared ReadOnly UlaznaZaglavlje As Tuple(Of String, String, Type)() = {
+        Tuple.Create("RMZ_DOK", "DokBrojKalk", GetType(String)), Tuple.Create("RMZ_DATDOK", "DatDok", GetType(Date)), Tuple.Create("RMZ_DOKPRATECI", "PomDok", GetType(String)),
+        Tuple.Create("RMZ_PARTNER", "Partner", GetType(String)), Tuple.Create("RMZ_FAKIZNOS", "IznosSAPDV", GetType(Decimal)), Tuple.Create("RMZ_PDVDA", "PDVDa", GetType(Decimal)),
+        Tuple.Create("RMZ_PDVNE", "PDVNe", GetType(Decimal)), Tuple.Create("RMZ_OBRJED", "ObrJed", GetType(String)), Tuple.Create("RMZ_DPO", "DPO", GetType(Date)),
+        Tuple.Create("RMZ_POS_SIFRAOSIGURANJA", "Oznaka", GetType(String)), Tuple.Create("RMZ_NARUDZBA", "Narudzba", GetType(String))}
+
+    Private Shared Function UlaznaZaglavlja() As DataTable
+        Dim z As New DataTable("Zaglavlja")
+        z.Columns.Add("RMZ_ID", GetType(Integer))
+        For Each k In UlaznaZaglavlje
+            z.Columns.Add(k.Item1, k.Item3)
+        Next
+        Return z
+    End Function
+
+    ''' <summary>Keeps an incoming invoice: its header (a new one, ZagID -1, under the next free id) and its cost lines in place of those kept before; gives the header's id.</summary>
+    Private Function SnimiUlaznuFakturu(firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        Dim id = CInt(ulaz("ZagID"))
+        SyncLock _lock
+            Dim ds = Kept(firma, "UF", True)
+            If Not ds.Tables.Contains("Zaglavlja") Then
+                ds.Tables.Add(UlaznaZaglavlja())
+                Dim stavke = CType(ulaz("DSSTA"), DataSet).Tables(0).Clone()
+                stavke.Columns.Add("RMZ_ID", GetType(Integer))
+                ds.Tables.Add(stavke)
+            End If
+            Dim z = ds.Tables("Zaglavlja"), s = ds.Tables(1)
+            If id <= 0 Then id = z.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("RMZ_ID"))).DefaultIfEmpty(0).Max() + 1
+            For Each r In z.Select("RMZ_ID = " & id).Concat(s.Select("RMZ_ID = " & id)).ToList()
+                r.Table.Rows.Remove(r)
+            Next
+            z.Rows.Add({CObj(id)}.Concat(UlaznaZaglavlje.Select(Function(k) ulaz(k.Item2))).ToArray())
+            For Each r As DataRow In CType(ulaz("DSSTA"), DataSet).Tables(0).Rows
+                Dim n = s.Rows.Add(r.ItemArray.Concat({CObj(id)}).ToArray())
+                If CInt(n("RMS_ID")) <= 0 Then n("RMS_ID") = s.Rows.Cast(Of DataRow)().Select(Function(x) CInt(x("RMS_ID"))).Max() + 1
+            Next
+        End SyncLock
+        Return New Dictionary(Of String, Object) From {{"", id}, {"sMessage", ""}}
+    End Function
+
+    ''' <summary>The kept incoming invoices as the list reads them (one row a header, its first line as Sifra) or as UF_Load reads one (one row a line).</summary>
+    Private Function UlazneFakture(firma As String, poStavkama As Boolean, ulaz As Dictionary(Of String, Object)) As DataSet
+        Dim t As New DataTable("Zaglavlja")
+        Dim odgovor As New DataSet("UlazneFakture")
+        odgovor.Tables.Add(t)
+        SyncLock _lock
+            Dim ds = Kept(firma, "UF", False)
+            Dim naziv = Function(porodica As String, kljuc As String, vrijednost As Object, kolona As String)
+                            Dim p = Kept(firma, porodica, False)
+                            Dim r = If(p Is Nothing OrElse p.Tables.Count = 0, Nothing, p.Tables(0).Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x(kljuc)) = Convert.ToString(vrijednost)))
+                            Return If(r Is Nothing, "", Convert.ToString(r(kolona)))
+                        End Function
+            Dim ima = ds IsNot Nothing AndAlso ds.Tables.Contains("Zaglavlja")
+            t.Merge(UlaznaZaglavlja())
+            For Each k In If(poStavkama, {"P_NAZIV", "OJ_NAZIV", "RMS_ID", "RMS_SIFRA", "ART_NAZIV", "RMS_ULAZ", "RMS_ULAZVPV"}, {"PARTNERNAZIV", "OBRJEDNAZIV", "Sifra", "RMZ_DDC", "DOCFLAG"})
+                t.Columns.Add(k, If(k = "RMS_ULAZ" OrElse k = "RMS_ULAZVPV", GetType(Decimal), If(k = "RMS_ID" OrElse k = "DOCFLAG", GetType(Integer), GetType(String))))
+            Next
+            For Each z As DataRow In If(ima, ds.Tables("Zaglavlja").Rows.Cast(Of DataRow)().ToArray(), {})
+                If poStavkama AndAlso CInt(z("RMZ_ID")) <> CInt(ulaz("ZagID")) Then Continue For
+                Dim stavke = ds.Tables(1).Select("RMZ_ID = " & CInt(z("RMZ_ID")))
+                Dim prvi = z.ItemArray.Concat({CObj(naziv("Partneri", "P_SIFRA", z("RMZ_PARTNER"), "P_NAZIV")), naziv("ObrJed", "OJ_ID", z("RMZ_OBRJED"), "OJ_NAZIV")}).ToArray()
+                If Not poStavkama Then
+                    t.Rows.Add(prvi.Concat({If(stavke.Length = 0, DBNull.Value, stavke(0)("SIFRA")), "", CObj(0)}).ToArray())
+                    Continue For
+                End If
+                For Each s In stavke
+                    t.Rows.Add(prvi.Concat({s("RMS_ID"), s("SIFRA"), s("NAZIV"), s("KOL"), s("IZNOS")}).ToArray())
+                Next
+            Next
+        End SyncLock
+        Return odgovor
+    End Function
+
+    ' The print columns of an invoice and the kept header (RMZag) or line (RMSta) column each is read from; numbers and dates typed.
+    Private Shared ReadOnly IspisKolone As String()() = {
+        ({"DOK", "RMZ_DOK"}), ({"DATDOK", "RMZ_DATDOK"}), ({"DPO", "RMZ_DPO"}), ({"VALUTA", "RMZ_VALUTA"}), ({"NAPOMENA", "RMZ_NAPOMENA"}), ({"KONTO", "RMZ_SKLADISTE"}),
+        ({"FISKLANI_ISJECAK", "RMZ_BF"}), ({"PARTNER_SIFRA", "RMZ_PARTNER"}), ({"PARTNER_NAZIV", "PARTNERNAZIV"}), ({"PRIMALAC_OPIS", "RMZ_PRIMALACOPIS"}), ({"OTPREMNICE", "RMZ_DOKPRATECI"}),
+        ({"DATUM_OTPREME", "RMZ_DATDOKPRATECI"}), ({"OZNAKA", "RMZ_POS_SIFRAOSIGURANJA"}), ({"VOZAC", "RMZ_VOZAC"}), ({"NARUDZBA_BROJ", "RMZ_NARUDZBA"}), ({"NARUDZBA_DATUM", "RMZ_DATNARUDZBE"}),
+        ({"ARTIKAL_SIFRA", "RMS_SIFRA"}), ({"ARTIKAL_NAZIV", "ART_NAZIV"}), ({"ARTIKAL_JM", "ART_JM"}), ({"ARTIKAL_KAT", "ART_KATBR"}), ({"ARTIKAL_GRUPA", "AGP_NAZIV"}), ({"PAKOVANJE", "ART_PAKOVANJE"}),
+        ({"KOL", "RMS_IZLAZ"}), ({"CIJENABEZ", "RMS_VPC"}), ({"CIJENASA", "RMS_MPC"}), ({"POPUST", "RMS_POPUSTV"}), ({"POPUSTPOS", "RMS_POPUSTPOS"}), ({"POPUSTPOSRACUNICA", "RMS_POPUSTRACUNICA"}),
+        ({"POPUSTOPIS", "RMS_POPUSTOPIS"}), ({"RMS_TARIFA", "RMS_TARIFA"}), ({"POREZPOS", "RMS_POREZPOS"}), ({"RMS_POREZPOS", "RMS_POREZPOS"}), ({"POREZ", "RMS_POREZ"}), ({"POREZ_PRECIZNI", "RMS_IZLAZPOREZV"}),
+        ({"OSNOVICA", "RMS_IZLAZVPV"}), ({"IZNOSBEZ", "RMS_IZLAZVPV"}), ({"IZNOSSA", "RMS_IZLAZMPV"}), ({"DODATNIOPIS", "RMS_DODATNIOPIS"}), ({"SERBR", "RMS_SERBR"}), ({"GARANCIJA", "RMS_GARANCIJA"}),
+        ({"ROKTRAJANJA", "RMS_ROK"}), ({"CIJENAPOPUSTBEZ", ""}), ({"CIJENAPOPUSTSA", ""}), ({"POPUST_IZNOS", ""}), ({"UPLATA", ""}), ({"MASA", ""}), ({"MASABRUTO", ""}), ({"ZAPREMINA", ""}),
+        ({"TROSARINA", ""}), ({"TROSARINAIZNOS", ""}), ({"PRELEVMAN", ""}), ({"BEZTROSARINE", ""}), ({"RBR", ""}), ({"KO", ""}), ({"JUZER", ""}), ({"UGOVOR", ""}), ({"UG_DATUMUGOVORA", ""}),
+        ({"NACINPLACANJA", ""}), ({"MJESTOIZDAVANJA", ""}), ({"ARTIKAL_BARKOD", ""}), ({"PARTNER_GRAD", ""}), ({"PARTNER_KANTON", ""}), ({"PARTNER_ZIP", ""}), ({"PARTNER_ULICA", ""}),
+        ({"PARTNER_TEL", ""}), ({"PARTNER_JMB", ""}), ({"PARTNER_DRZAVA", ""}), ({"PNB", ""}), ({"KOMERCIJALIST_NAZIV", ""}), ({"ISPORUKA", ""})}
+
+    ''' <summary>The print data of a kept invoice: table Faktura, one row a line with its header's values (the discounted unit prices and the discount from the line's amounts), and its payment methods (NP).</summary>
+    Private Function IspisFakture(firma As String, fazID As Integer) As DataSet
+        Dim odgovor As New DataSet("RMIzvjestaji1")
+        Dim t = odgovor.Tables.Add("Faktura")
+        Dim brojevi = {"KOL", "CIJENABEZ", "CIJENASA", "POPUST", "POPUSTPOS", "POREZPOS", "RMS_POREZPOS", "POREZ", "POREZ_PRECIZNI", "OSNOVICA", "IZNOSBEZ", "IZNOSSA", "CIJENAPOPUSTBEZ", "CIJENAPOPUSTSA",
+                       "POPUST_IZNOS", "UPLATA", "MASA", "MASABRUTO", "ZAPREMINA", "TROSARINA", "TROSARINAIZNOS", "PRELEVMAN", "BEZTROSARINE", "PAKOVANJE"}
+        For Each k In IspisKolone
+            t.Columns.Add(k(0), If(brojevi.Contains(k(0)), GetType(Decimal), If({"DATDOK", "DPO", "DATUM_OTPREME", "NARUDZBA_DATUM", "UG_DATUMUGOVORA"}.Contains(k(0)), GetType(Date), If(k(0) = "KONTO" OrElse k(0) = "RBR", GetType(Integer), GetType(String)))))
+        Next
+        odgovor.Tables.Add("NP").Columns.Add("NP_NAZIV")
+        SyncLock _lock
+            Dim z = Kept(firma, "RMZag", False).Tables(0).Select("RMZ_ID = " & fazID).FirstOrDefault()
+            If z Is Nothing Then Return odgovor
+            For Each s In Kept(firma, "RMSta", False).Tables(0).Select("RMZ_ID = " & fazID)
+                Dim red = t.NewRow()
+                For Each k In IspisKolone.Where(Function(x) x(1) <> "")
+                    Dim izvor = If(z.Table.Columns.Contains(k(1)), z(k(1)), If(s.Table.Columns.Contains(k(1)), s(k(1)), DBNull.Value))
+                    red(k(0)) = If(IsDBNull(izvor) OrElse (TypeOf izvor Is Date AndAlso CDate(izvor) = Date.MinValue), If(brojevi.Contains(k(0)), CObj(0D), If(t.Columns(k(0)).DataType Is GetType(String), CObj(""), DBNull.Value)), izvor)
+                Next
+                For Each k In brojevi.Where(Function(x) IsDBNull(red(x)))
+                    red(k) = 0D
+                Next
+                red("RBR") = t.Rows.Count + 1
+                If CDec(red("KOL")) <> 0 Then red("CIJENAPOPUSTBEZ") = CDec(red("IZNOSBEZ")) / CDec(red("KOL")) : red("CIJENAPOPUSTSA") = CDec(red("IZNOSSA")) / CDec(red("KOL"))
+                red("POPUST_IZNOS") = CDec(red("CIJENABEZ")) * CDec(red("KOL")) - CDec(red("IZNOSBEZ"))
+                t.Rows.Add(red)
+            Next
+        End SyncLock
+        Return odgovor
     End Function
 
     ''' <summary>The ledger's orders: one row per order type, number and year of the kept lines (columns VN ... with the given prefix), with their key LokalniID (type-number-year).</summary>
