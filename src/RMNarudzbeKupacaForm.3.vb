@@ -745,6 +745,7 @@ Partial Public Class RMNarudzbeKupacaForm
 
                 If bjoir <> 0 Then
 
+                    cPartner = New classPartneri(NullToPrazno(GVZag.GetRowCellValue(e.FocusedRowHandle, colRMZ_PARTNER)))
                     NapuniUgovorneStavke(GVZag.GetRowCellValue(e.FocusedRowHandle, Me.colRMZ_REAL_UGOVORID))
 
                 End If
