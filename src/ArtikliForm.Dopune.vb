@@ -322,6 +322,22 @@ Partial Public Class ArtikliForm
         SetHourGlass(False)
     End Sub
 
+    ''' <summary>
+    ''' The save's answer (classArtikal.SnimiAsync tells the form on its thread): a message is shown and the article
+    ''' cache refreshed; a clean save gives the grid row its till PLU.
+    ''' </summary>
+    Public Sub SnimiEnd(ByVal Sifra As String, ByVal newPLU As Integer, ByVal sMessage As String)
+        If Not String.IsNullOrWhiteSpace(sMessage) Then
+            ErrorMessage(If(IsNumeric(sMessage), LR(CInt(sMessage), -1), sMessage))
+            Threading.ThreadPool.QueueUserWorkItem(AddressOf classArtikal.QueueArtikli, 2)
+            Exit Sub
+        End If
+        Dim r As DataRow = DTArt.Rows.Find(Sifra)
+        If r Is Nothing OrElse newPLU = -1 Then Exit Sub
+        r("ART_POS_PLUKASE") = newPLU
+        r.AcceptChanges()
+    End Sub
+
 #Region "Handlers"
     ''' <summary>A new article may not take a code another article already has.</summary>
     Private Sub txtSifra_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles txtSifra.Validating
@@ -374,6 +390,42 @@ Partial Public Class ArtikliForm
 
     Private Sub GVDocs_RowClick(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowClickEventArgs) Handles GVDocs.RowClick
         If e.Button = MouseButtons.Left AndAlso e.Clicks >= 2 AndAlso e.RowHandle >= 0 Then cmd_View_Click(sender, e)
+    End Sub
+
+    ''' <summary>The picture from the camera capture, as the price list's picture label takes it (the save scales it).</summary>
+    Private Sub lblImgArtikal_Click(sender As Object, e As EventArgs) Handles lblImgArtikal.Click
+        Using frm As New CaptureForm
+            frm.SetCaptureCallBack = Sub(Slika As Image) If Slika IsNot Nothing Then imgArtikal.Image = Slika
+            frm.ShowDialog(Me)
+            frm.Close()
+        End Using
+    End Sub
+
+    ''' <summary>The volume from length x width x height (ArtikliPreracunZapremine) into the volume field.</summary>
+    Private Sub lblZapremina_Click(sender As Object, e As EventArgs) Handles lblZapremina.Click
+        Using frm As New ArtikliPreracunZapremine
+            frm.DecimalCallback = Sub(decValue As Decimal) ceZapremina.EditValue = decValue
+            frm.ShowDialog(Me)
+            frm.Close()
+        End Using
+    End Sub
+
+    ''' <summary>The FZO codes and quantities ("code;qty|code;qty") edited in their grid (ArtikliFZOForm).</summary>
+    Private Sub txtFZO_DoubleClick(sender As Object, e As EventArgs) Handles txtFZO.DoubleClick
+        Using frm As New ArtikliFZOForm With {.MyFZO = txtFZO.Text.Trim}
+            frm.MyCallBack = Sub(Napomena As String) txtFZO.Text = Napomena
+            frm.ShowDialog(Me)
+        End Using
+    End Sub
+
+    ''' <summary>A note from the notes list appended to the second name (a new line unless it is blank), as the notes' labels of the other screens do.</summary>
+    Private Sub lblNaziv2_Click(sender As Object, e As EventArgs) Handles lblNaziv2.Click
+        Using frm As New NapomeneForm
+            frm.SetNapomeneCallBack = Sub(Napomena As String) txtNaziv2.Text = If(String.IsNullOrWhiteSpace(txtNaziv2.Text), Napomena, txtNaziv2.Text & vbNewLine & Napomena)
+            frm.VrstaPoziva = VrstaPozivaEnum.Sifra
+            frm.ShowDialog(Me)
+            frm.Close()
+        End Using
     End Sub
 #End Region
 

@@ -451,8 +451,12 @@ Namespace CloudSifrarnici
         ''' </summary>
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)> _
         Public Function BeginSnimi_Tarife(ByVal Firma As String, ByVal isNew As Boolean, ByVal DSS As System.Data.DataSet, ByRef sMessage As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements LineWin.CloudSifrarnici.ICloudSifrarnici.BeginSnimi_Tarife
-            Return MyBase.Channel.BeginSnimi_Tarife(Firma, isNew, DSS, sMessage, callback, asyncState)
+            ' The call runs as the synchronous operation on a worker thread: Mono's channel takes the first argument
+            ' of an End method as its IAsyncResult, and this End lists sMessage first.
+            Return New Snimi_TarifeDelegat(AddressOf Me.Snimi_Tarife).BeginInvoke(Firma, isNew, DSS, sMessage, callback, asyncState)
         End Function
+
+        Private Delegate Function Snimi_TarifeDelegat(ByVal Firma As String, ByVal isNew As Boolean, ByVal DSS As System.Data.DataSet, ByRef sMessage As String) As String
 
         ''' <summary>
         ''' sMessage comes before result here, the reverse of the other End methods, so calls
@@ -460,7 +464,7 @@ Namespace CloudSifrarnici
         ''' </summary>
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)> _
         Public Function EndSnimi_Tarife(ByRef sMessage As String, ByVal result As System.IAsyncResult) As String Implements LineWin.CloudSifrarnici.ICloudSifrarnici.EndSnimi_Tarife
-            Return MyBase.Channel.EndSnimi_Tarife(sMessage, result)
+            Return CType(CType(result, System.Runtime.Remoting.Messaging.AsyncResult).AsyncDelegate, Snimi_TarifeDelegat).EndInvoke(sMessage, result)
         End Function
 
         ''' <summary>
