@@ -92,6 +92,7 @@ Public Class JobsArtikliTests
             classArtikal.QueueArtikli(1)
             classSklad.QueueSklad(1)
             classSklad.QueueSkladUserRights(1)
+            classCjenovnik.QueueSkladCijene_Stream(1)
             Dim a = OtvoriSif(Of ArtikliForm)(f, f.SIFArtikli)
             For Each art In {({"A100", "Sok od jabuke", "l", 1, "E"}), ({"A200", "Hljeb bijeli", "kom", 2, "A"})}
                 Klik(a.btnNovi)
@@ -121,6 +122,8 @@ Public Class JobsArtikliTests
         Assert.Equal("Hljeb bijeli", art2("ART_NAZIV"))
         Assert.Equal("kom", art2("ART_JM"))
         Assert.Null(classArtikal.cacheArtikli.Rows.Find("A300"))
+        ' A new article joins the active warehouses only (1 and 2).
+        Assert.Equal({"1", "2"}, classCjenovnik.cacheSkladCijene.Select("SKC_SIFRA='A100'").Select(Function(r) Convert.ToString(r("SKC_SKLADISTE"))).OrderBy(Function(x) x).ToArray())
     End Sub
 
     <Fact>
