@@ -314,8 +314,7 @@ Public Class classVauceri
 
 
     ''' <summary>
-    ''' Same flow as SnimiZaglavlje. The callback receives zagID, not staID, as its first argument,
-    ''' together with the new item ID.
+    ''' Same flow as SnimiZaglavlje: the callback receives the item's temporary staID and the new item ID.
     ''' </summary>
     Friend Sub SnimiStavku(isNew As Boolean, staID As Integer, zagID As Integer, SerBr As String, Kolicina As Decimal)
         Dim NewID As Integer
@@ -340,7 +339,7 @@ Public Class classVauceri
         End Try
 
         '' na kraju updejtanje formi 
-        _ClientForm.Invoke(_callClient, zagID, NewID, Greska)
+        _ClientForm.Invoke(_callClient, staID, NewID, Greska)
 
         Threading.Thread.Sleep(1)
 

@@ -109,6 +109,10 @@ Public Class Store
         ' The payroll headers are saved and read by operations that name no family of their own.
         If op.Name = "PopulateGridZag" OrElse op.Name = "SnimiObracun" Then porodica = "ObracunPlata"
         If IstaPorodica.ContainsKey(porodica) Then porodica = IstaPorodica(porodica)
+        ' The vouchers' headers and items (Vauceri_SnimiZaglavlje, Vauceri_SnimiStavku ...) are kept apart; a voucher's
+        ' items are those whose VZ_ID is its header's id (ZagID).
+        If op.Name.StartsWith("Vauceri_") Then porodica = If(op.Name.EndsWith("Sta") OrElse op.Name.EndsWith("Stavku"), "VauceriSta", "VauceriZag")
+        If op.Name = "Vauceri_PopulateGridSta" Then ulaz("VZ_ID") = ulaz("ZagID")
         ' The real-estate objects and the hotel's properties share their operations' names: kept apart.
         If op.Contract = "ICloudReal" AndAlso porodica = "Objekti" Then porodica = "RealObjekti"
         Dim firma = ulaz.Where(Function(p) p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) >= 0 AndAlso TypeOf p.Value Is String).Select(Function(p) CStr(p.Value)).FirstOrDefault()

@@ -148,4 +148,67 @@ Public Class JobsArtikliTests
         Assert.Equal(0D, CDec(classTarife.cacheTarife.Rows.Find("K")("TAR_POSTO")))
     End Sub
 
+    ''' <summary>A code typed into a field and the field left, as a person leaves it (its Validating and Validated).</summary>
+    Private Shared Function Upisi(ByVal ctl As Control, ByVal tekst As String) As Boolean
+        ctl.Text = tekst
+        Dim e As New System.ComponentModel.CancelEventArgs()
+        GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, New Object() {e})
+        If Not e.Cancel Then GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, New Object() {EventArgs.Empty})
+        Return Not e.Cancel
+    End Function
+
+    <Fact>
+    Public Sub VauceriSavesAVoucherOfItsIssuerForTwoWarehousesAndWarnsOfAMissingIssuer()
+        ' The issuer, as PartneriForm saves a partner (classPartneri.SnimiAsync).
+        classPartneri.QueuePartneri(1)
+        Dim p = classPartneri.cachePartneri.NewRow()
+        p("P_SIFRA") = "B01" : p("P_NAZIV") = "Bon centar d.o.o."
+        Call New classPartneri().SnimiAsync(True, p)
+        Assert.True(SacekajDok(Function()
+                                   classPartneri.QueuePartneri(1)
+                                   Return classPartneri.cachePartneri.Rows.Count = 1
+                               End Function))
+        Using f = Glavna()
+            classPartneri.QueuePartneri(1)
+            classSklad.QueueSklad(1)
+            classSklad.QueueSkladUserRights(1)
+            Dim v = OtvoriSif(Of VauceriForm)(f, f.SIFVauceri)
+            Assert.Equal(2, v.GViewSklad.RowCount)
+            Klik(v.btnNovoZaglavlje)
+            v.txtNaziv.Text = "Poklon bon 50"
+            v.ceVrijednost.EditValue = 50D
+            v.deVrijediOd.EditValue = New Date(2026, 1, 1)
+            v.deVrijediDo.EditValue = New Date(2026, 12, 31)
+            v.GViewSklad.SelectRow(0)
+            v.GViewSklad.SelectRow(1)
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(v.btnSnimiZag)))
+            Assert.True(Upisi(v.txtIzdavac, "B01"))
+            Assert.Equal("Bon centar d.o.o.", v.lbnIzdavac.Text)
+            Klik(v.btnSnimiZag)
+            Assert.True(SacekajDok(Function() v.GVZag.RowCount = 1 AndAlso CInt(v.GVZag.GetFocusedRowCellValue(v.colVZ_ID)) > 0))
+            Klik(v.btnNovaStavka)
+            For Each serBr In {"BON-0001", "BON-0002"}
+                v.txtSerBr.Text = serBr
+                v.ceKolicina.EditValue = 1D
+                Klik(v.btnSnimiSta)
+            Next
+            Assert.True(SacekajDok(Function() v.GVSta.RowCount = 2 AndAlso Enumerable.Range(0, 2).All(Function(i) CInt(v.GVSta.GetRowCellValue(i, v.colVS_ID)) > 0)))
+            Klik(v.btnOtkaziSta)
+            v.Close()
+        End Using
+        ' The screen opened again lists what the server kept.
+        Using f = Glavna()
+            Dim v = OtvoriSif(Of VauceriForm)(f, f.SIFVauceri)
+            Assert.True(SacekajDok(Function() v.GVZag.RowCount = 1))
+            Dim zag = CType(v.GCZag.DataSource, DataTable).Rows(0)
+            Assert.Equal("Poklon bon 50", zag("VZ_NAZIV"))
+            Assert.Equal("B01", zag("VZ_IZDAVACID"))
+            Assert.Equal("1,2", zag("VZ_SKLADISTA"))
+            Assert.Equal(50D, CDec(zag("VZ_VRIJEDNOST")))
+            Assert.True(SacekajDok(Function() v.GVSta.RowCount = 2))
+            Assert.Equal({"BON-0001", "BON-0002"}, Enumerable.Range(0, 2).Select(Function(i) CStr(v.GVSta.GetRowCellValue(i, v.colVS_SERBR))).OrderBy(Function(x) x).ToArray())
+            v.Close()
+        End Using
+    End Sub
+
 End Class
