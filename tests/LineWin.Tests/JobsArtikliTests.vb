@@ -211,4 +211,32 @@ Public Class JobsArtikliTests
         End Using
     End Sub
 
+    ''' <summary>Issue 16: the FZO field's double click opens its codes in the FZO grid (ArtikliFZOForm), whose save gives them back.</summary>
+    <Fact>
+    Public Sub ArtikliFzoDoubleClickEditsTheCodesInTheirGrid()
+        Using f = Glavna()
+            Dim a = OtvoriSif(Of ArtikliForm)(f, f.SIFArtikli)
+            Klik(a.btnNovi)
+            a.txtFZO.Text = "F1;2"
+            Dim procitano As Integer = -1
+            Using t As New Timer With {.Interval = 100}
+                AddHandler t.Tick, Sub()
+                                       For Each fzo In Application.OpenForms.OfType(Of ArtikliFZOForm)().ToList()
+                                           Dim dt = CType(fzo.GControl.DataSource, DataTable)
+                                           procitano = dt.Rows.Count
+                                           dt.Rows.Add("F2", 0.5D)
+                                           Klik(fzo.btnSnimi)
+                                       Next
+                                   End Sub
+                t.Start()
+                GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(a.txtFZO, New Object() {EventArgs.Empty})
+                t.Stop()
+            End Using
+            Assert.Equal(1, procitano)
+            Assert.Equal("F1;2|F2;" & CStr(0.5D), a.txtFZO.Text)
+            Klik(a.btnIzlaz)
+            a.Close()
+        End Using
+    End Sub
+
 End Class
