@@ -417,16 +417,6 @@ Partial Public Class ArtikliForm
             frm.ShowDialog(Me)
         End Using
     End Sub
-
-    ''' <summary>A note from the notes list appended to the second name (a new line unless it is blank), as the notes' labels of the other screens do.</summary>
-    Private Sub lblNaziv2_Click(sender As Object, e As EventArgs) Handles lblNaziv2.Click
-        Using frm As New NapomeneForm
-            frm.SetNapomeneCallBack = Sub(Napomena As String) txtNaziv2.Text = If(String.IsNullOrWhiteSpace(txtNaziv2.Text), Napomena, txtNaziv2.Text & vbNewLine & Napomena)
-            frm.VrstaPoziva = VrstaPozivaEnum.Sifra
-            frm.ShowDialog(Me)
-            frm.Close()
-        End Using
-    End Sub
 #End Region
 
 End Class
