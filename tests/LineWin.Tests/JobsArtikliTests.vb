@@ -127,7 +127,7 @@ Public Class JobsArtikliTests
     End Sub
 
     <Fact>
-    Public Sub TarifeSavesTwoRates()
+    Public Sub TarifeSavesTwoRatesAndAnEdit()
         Using f = Glavna()
             classTarife.QueueTarife(1)
             Dim t = OtvoriSif(Of TarifeForm)(f, f.SIFTarife)
@@ -140,11 +140,17 @@ Public Class JobsArtikliTests
                 Assert.Equal(0, ZatvoriPoruke(Sub() Klik(t.btnSnimi)))
             Next
             Assert.Equal(2, t.GVLista.RowCount)
+            ' An edit of the second rate's name.
+            t.GVLista.FocusedRowHandle = t.GVLista.LocateByValue(0, "TAR_BROJ", "K")
+            Klik(t.btnIzmjeni)
+            CType(t.GCUredi.DataSource, DataTable).Rows(0)("TAR_NAZIV") = "Oslobodjeno PDV-a"
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(t.btnSnimi)))
             Sacekaj()
             t.Close()
         End Using
         classTarife.QueueTarife(1)
         Assert.Equal("PDV 17%", classTarife.cacheTarife.Rows.Find("E")("TAR_NAZIV"))
+        Assert.Equal("Oslobodjeno PDV-a", classTarife.cacheTarife.Rows.Find("K")("TAR_NAZIV"))
         Assert.Equal(0D, CDec(classTarife.cacheTarife.Rows.Find("K")("TAR_POSTO")))
     End Sub
 
