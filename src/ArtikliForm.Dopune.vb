@@ -339,9 +339,9 @@ Partial Public Class ArtikliForm
     End Sub
 
 #Region "Handlers"
-    ''' <summary>A new article may not take a code another article already has.</summary>
+    ''' <summary>A new article, while it is entered, may not take a code another article already has.</summary>
     Private Sub txtSifra_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles txtSifra.Validating
-        If Not isNew OrElse txtSifra.Text.Trim = "" Then Exit Sub
+        If Not isNew OrElse Not isLockedWindow OrElse txtSifra.Text.Trim = "" Then Exit Sub
         If classArtikal.cacheArtikli IsNot Nothing AndAlso classArtikal.cacheArtikli.Rows.Contains(txtSifra.Text.Trim) Then
             WarningMessage(LR(173, -1))
             e.Cancel = True

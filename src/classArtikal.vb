@@ -350,6 +350,8 @@ Partial Public Class classArtikal
         End Try
 
         If String.IsNullOrEmpty(Message) Then
+            ' A new article joins the cache, as the other code lists' saves add theirs.
+            If isNew AndAlso dRow.RowState = DataRowState.Detached AndAlso dRow.Table Is cacheArtikli AndAlso Not cacheArtikli.Rows.Contains(SnimljenaSifra) Then cacheArtikli.Rows.Add(dRow)
             Dim dr As DataRow = cacheArtikli.Rows.Find(SnimljenaSifra)
             If dr IsNot Nothing AndAlso noviPLU <> -1 Then
                 dr("ART_POS_PLUKASE") = noviPLU

@@ -85,7 +85,7 @@ Public Class JobsArtikliTests
     End Sub
 
     <Fact>
-    Public Sub ArtikliSavesTwoArticlesAndWarnsOfAnEmptyName()
+    Public Sub ArtikliSavesTwoArticlesAnEditAndWarnsOfAnEmptyName()
         Tarife()
         Grupe()
         Using f = Glavna()
@@ -111,13 +111,21 @@ Public Class JobsArtikliTests
             Assert.Equal(1, ZatvoriPoruke(Sub() Klik(a.btnPrintaj)))
             Klik(a.btnIzlaz)
             Assert.Equal(2, a.GView.RowCount)
+            ' An edit of the first article's name, once its save has come back.
+            Assert.True(SacekajDok(Function() classArtikal.cacheArtikli.Rows.Contains("A100") AndAlso classArtikal.cacheArtikli.Rows.Contains("A200")))
+            a.GView.FocusedRowHandle = a.GView.LocateByValue(0, a.colART_SIFRA, "A100")
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(a.btnIzmjeni)))
+            Assert.Equal("Sok od jabuke", a.txtNaziv.Text)
+            a.txtNaziv.Text = "Sok od jabuke 1 l"
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(a.btnPrintaj)))
+            Assert.True(SacekajDok(Function() a.GControl.Visible))
             Sacekaj()
             a.Close()
         End Using
         classArtikal.QueueArtikli(1)
         Dim art1 = classArtikal.cacheArtikli.Rows.Find("A100")
         Dim art2 = classArtikal.cacheArtikli.Rows.Find("A200")
-        Assert.Equal("Sok od jabuke", art1("ART_NAZIV"))
+        Assert.Equal("Sok od jabuke 1 l", art1("ART_NAZIV"))
         Assert.Equal("E", art1("ART_TARIFA"))
         Assert.Equal("Hljeb bijeli", art2("ART_NAZIV"))
         Assert.Equal("kom", art2("ART_JM"))
