@@ -28,11 +28,18 @@ Partial Public Class SkladForm
     End Sub
 
     ''' <summary>The list, with the title and firm that PrintableComponent1_CreateReportHeaderArea draws.</summary>
+    ''' <summary>While the editor is shown (LockBasicWindow) this button saves the warehouse.</summary>
     Private Sub btnPrintaj_Click(sender As Object, e As EventArgs) Handles btnPrintaj.Click
-        PrintableComponent1.ShowRibbonPreview(Me.LookAndFeel)
+        If isLockedWindow Then Snimi() Else PrintableComponent1.ShowRibbonPreview(Me.LookAndFeel)
     End Sub
 
+    ''' <summary>While the editor is shown this button cancels the edit and returns to the list.</summary>
     Private Sub btnIzlaz_Click(sender As Object, e As EventArgs) Handles btnIzlaz.Click
+        If isLockedWindow Then
+            Sviraj("OTKAZ")
+            LockBasicWindow(False)
+            Return
+        End If
         Sviraj("IZLAZ")
         Me.Close()
     End Sub
@@ -45,6 +52,148 @@ Partial Public Class SkladForm
         GControl.DataSource = classSklad.PopulateGridSklad(False, CByte(VrstaSkladista))
         PopulateComboBoxova()
         isLoading = False
+    End Sub
+
+    Private Sub btnNovi_Click(sender As Object, e As EventArgs) Handles btnNovi.Click
+        Novi()
+    End Sub
+
+    Private Sub btnIzmjeni_Click(sender As Object, e As EventArgs) Handles btnIzmjeni.Click
+        Izmjeni()
+    End Sub
+
+    Private Sub btnBrisi_Click(sender As Object, e As EventArgs) Handles btnBrisi.Click
+        Brisi()
+    End Sub
+
+    Private Sub GView_KeyDown(sender As Object, e As KeyEventArgs) Handles GView.KeyDown
+        Select Case e.KeyCode
+            Case Keys.Enter
+                Izmjeni()
+            Case Keys.Delete
+                Brisi()
+        End Select
+    End Sub
+
+    Private Sub GView_RowClick(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowClickEventArgs) Handles GView.RowClick
+        If e.Button = System.Windows.Forms.MouseButtons.Left And e.Clicks >= 2 And e.RowHandle >= 0 Then Izmjeni()
+    End Sub
+
+    ''' <summary>Ctrl+P prints the list, as on the other screens.</summary>
+    Private Sub SkladForm_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+        If e.Control AndAlso e.KeyCode = Keys.P AndAlso Not isLockedWindow Then PrintableComponent1.ShowRibbonPreview(Me.LookAndFeel)
+    End Sub
+
+    Private Sub SkladForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        If dvPrava IsNot Nothing Then dvPrava.Dispose()
+    End Sub
+
+    ''' <summary>The warehouse's document header takes the firm's data (name, address, numbers, text and heights).</summary>
+    Private Sub btnPreuzmiZaglavlje_Click(sender As Object, e As EventArgs) Handles btnPreuzmiZaglavlje.Click
+        Dim f As classMojaFirma = GetFirma()
+        txtNaziv.Text = f.FirmaIme : txtAdresa.Text = f.Adresa : txtZIP.Text = f.ZIP
+        txtTelefon.Text = f.Tel : txtFax.Text = f.Fax : txtEmail.Text = f.Email : txtWWW.Text = f.WWWW
+        txtJIB.Text = f.JIB : txtPIB.Text = f.PIB : txtSud.Text = f.SUD : txtDirektor.Text = f.Direktor
+        txtRTF.Text = f.RTF : txtFakturaFormula.Text = f.FakturaFormula
+        txtVisinaHeadera.Text = CStr(f.VisinaHeader) : txtVisinaFooter.Text = CStr(f.VisinaFooter)
+    End Sub
+
+    ''' <summary>The editor's fields by the tblSklad column each one keeps (the columns classSklad and the list read).</summary>
+    Private Function PoljaSkladista() As Dictionary(Of String, DevExpress.XtraEditors.TextEdit)
+        Return New Dictionary(Of String, DevExpress.XtraEditors.TextEdit) From {
+            {"SKL_NAZIV", txtNazivSkladista}, {"SKH_NAZIV", txtNaziv}, {"SKH_ADRESA", txtAdresa}, {"SKH_ZIP", txtZIP},
+            {"SKH_TEL", txtTelefon}, {"SKH_FAX", txtFax}, {"SKH_EMAIL", txtEmail}, {"SKH_WEB", txtWWW}, {"SKH_JIB", txtJIB},
+            {"SKH_PDV", txtPIB}, {"SKH_SUD", txtSud}, {"SKH_BANKA", txtBanka}, {"SKH_RACUN", txtRacun},
+            {"SKH_DIREKTOR", txtDirektor}, {"SKH_RTF", txtRTF}, {"SKH_OBRJED", txtObrJed}, {"SKH_FAKTURAFORMULA", txtFakturaFormula},
+            {"SKH_VISINAHEADERA", txtVisinaHeadera}, {"SKH_VISINAFOOTERA", txtVisinaFooter}}
+    End Function
+
+    Private Sub LockBasicWindow(ByVal ulaz As Boolean)
+        isLockedWindow = ulaz
+        ' The editor is placed over the hidden list, since the designer puts it elsewhere.
+        If ulaz Then xTC.Location = New Point(GControl.Left, GControl.Top)
+        GControl.Visible = Not ulaz
+        xTC.Visible = ulaz
+        btnNovi.Visible = Not ulaz
+        btnIzmjeni.Visible = Not ulaz
+        btnBrisi.Visible = Not ulaz
+        cboOpcije.Visible = Not ulaz
+        btnPrintaj.Text = If(ulaz, LR(162, 0), LR(160, 0))
+        btnIzlaz.Text = If(ulaz, LR(15, 0), LR(56, 1))
+        If ulaz Then txtNazivSkladista.Focus() Else GControl.Focus()
+    End Sub
+
+    Private Sub Novi()
+        LockBasicWindow(True)
+        For Each t As DevExpress.XtraEditors.TextEdit In PoljaSkladista().Values
+            t.Text = String.Empty
+        Next
+        lbnObrJed.Text = ""
+        ceAktivno.Checked = True
+        ceWeb.Checked = False
+        myID = 0
+        lblIDSkladista.Text = ""
+        isNew = True
+    End Sub
+
+    Private Sub Izmjeni()
+        If GView.FocusedRowHandle < 0 Then Return
+        Dim red As DataRow = GView.GetFocusedDataRow()
+        If red Is Nothing Then Return
+        myRowIndex = GView.FocusedRowHandle
+        LockBasicWindow(True)
+        For Each p In PoljaSkladista()
+            p.Value.Text = If(red.Table.Columns.Contains(p.Key), NullToPrazno(red(p.Key)), "")
+        Next
+        lbnObrJed.Text = classObrJed.GetObrJedNaziv(txtObrJed.Text)
+        ceAktivno.Checked = BitUBoolean(NullToNula(red("SKL_AKTIVNO")))
+        ceWeb.Checked = red.Table.Columns.Contains("SKL_WEB") AndAlso BitUBoolean(NullToNula(red("SKL_WEB")))
+        myID = CShort(red("SKL_ID"))
+        lblIDSkladista.Text = CStr(myID)
+        ' The users' rights on this warehouse.
+        dvPrava = New DataView(classSklad.cacheSkladUserRights)
+        If classSklad.cacheSkladUserRights.Columns.Contains("SUR_SKLADISTE") Then dvPrava.RowFilter = "SUR_SKLADISTE = " & myID
+        GCprava.DataSource = dvPrava
+        RefreshSlikaThreadStart()
+        isNew = False
+    End Sub
+
+    ''' <summary>Saves the warehouse (Snimi_Sklad) and shows the list as the server now has it.</summary>
+    Private Sub Snimi()
+        If txtNazivSkladista.Text.Trim = "" Then
+            WarningMessage(LR(176, -1) + vbCrLf + " - " + lblNazivSkladista.Text + vbCrLf + vbCrLf + LR(352, -1))
+            txtNazivSkladista.Focus()
+            Return
+        End If
+        Dim dt As New DataTable("tblSklad")
+        dt.Columns.Add("SKL_ID", GetType(Integer))
+        dt.Columns.Add("SKL_VRSTA_SKLADISTA", GetType(Integer))
+        dt.Columns.Add("SKL_AKTIVNO", GetType(Boolean))
+        dt.Columns.Add("SKL_WEB", GetType(Boolean))
+        Dim red As DataRow = dt.NewRow
+        For Each p In PoljaSkladista()
+            dt.Columns.Add(p.Key, If(p.Key.StartsWith("SKH_VISINA"), GetType(Decimal), GetType(String)))
+            red(p.Key) = If(p.Key.StartsWith("SKH_VISINA"), CObj(NullToNula(p.Value.Text)), p.Value.Text)
+        Next
+        red("SKL_ID") = If(isNew, -1, CInt(myID))
+        red("SKL_VRSTA_SKLADISTA") = VrstaSkladista
+        red("SKL_AKTIVNO") = ceAktivno.Checked
+        red("SKL_WEB") = ceWeb.Checked
+        dt.Rows.Add(red)
+        Dim id As Short = classSklad.Snimi(isNew, dt)
+        If id <= 0 Then Return
+        Sviraj("STAVKA")
+        LockBasicWindow(False)
+        GControl.DataSource = classSklad.PopulateGridSklad(False, CByte(VrstaSkladista))
+        GView.FocusedRowHandle = GView.LocateByValue(0, colSKL_ID, id)
+    End Sub
+
+    Private Sub Brisi()
+        If GView.FocusedRowHandle < 0 Then Return
+        Dim id As Short = CShort(GView.GetFocusedRowCellValue(colSKL_ID))
+        ShowYesNo(LR(2362, -1) & " " & id & " - " & NullToPrazno(GView.GetFocusedRowCellValue(colSKL_NAZIV)), "", LR(21, -1), False)
+        If gYesNo <> 1 Then Return
+        If classSklad.Brisi(id) Then GControl.DataSource = classSklad.PopulateGridSklad(False, CByte(VrstaSkladista))
     End Sub
 
 End Class

@@ -48,4 +48,56 @@ Partial Public Class classSklad
         Return NullToPrazno(konto)
     End Function
 
+    ''' <summary>
+    ''' Saves one warehouse (its tblSklad row in DSS, SKL_ID -1 for a new one) through Snimi_Sklad and
+    ''' reloads the cache from the server; gives the warehouse's id, 0 when the save failed.
+    ''' </summary>
+    Friend Shared Function Snimi(ByVal isNew As Boolean, ByVal dt As DataTable) As Short
+        Dim id As Short = 0
+        Dim sMessage As String = ""
+        Dim dss As New DataSet("Sklad")
+        dss.Tables.Add(dt)
+        Dim client As New CloudArtikli.CloudArtikliClient
+        client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        client.ClientCredentials.UserName.Password = gAutoLoginPassword
+        client.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudArtikli"))
+        Try
+            id = client.Snimi_Sklad(gFirmaGUID, isNew, dss, sMessage)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classSklad-Snimi", ex.ToString)
+            Return 0
+        End Try
+        If Not String.IsNullOrWhiteSpace(sMessage) Then
+            ErrorMessage(If(IsNumeric(sMessage), LR(CInt(sMessage), -1), sMessage))
+            Return 0
+        End If
+        QueueSklad(1)
+        Return id
+    End Function
+
+    ''' <summary>Deletes a warehouse through Brisi_Sklad and reloads the cache; False with the server's message shown.</summary>
+    Friend Shared Function Brisi(ByVal Skladiste As Short) As Boolean
+        Dim odg As String = ""
+        Dim client As New CloudArtikli.CloudArtikliClient
+        client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        client.ClientCredentials.UserName.Password = gAutoLoginPassword
+        client.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudArtikli"))
+        Try
+            odg = client.Brisi_Sklad(gFirmaGUID, Skladiste)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classSklad-Brisi", ex.ToString)
+            Return False
+        End Try
+        If Not String.IsNullOrWhiteSpace(odg) Then
+            ErrorMessage(If(IsNumeric(odg), LR(CInt(odg), -1), odg))
+            Return False
+        End If
+        QueueSklad(1)
+        Return True
+    End Function
+
 End Class
