@@ -684,6 +684,57 @@ Partial Public Class POSForm
         If e.KeyCode = Keys.Enter Then IzmjeniProc()
     End Sub
 
+    ''' <summary>
+    ''' The till's store as after a change of its parameters (ParametriProcCallBack: the entry fields, the store's
+    ''' retail row, or no work without it), the store's header data for the receipt, an empty receipt and the
+    ''' walk-in buyer.
+    ''' </summary>
+    Private Sub POSForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        isLoading = True
+        ParametriProcCallBack("")
+        drProdavnica = classSklad.cacheSklad.Rows.Find(GetKasa.Skladiste)
+        If drSkladPOS IsNot Nothing Then myVS = CType(drSkladPOS("POS_VRSTA_SKLADISTA"), VrsteSkladista)
+        bFiskalizacijaOK = (FiskVrstaG <> FiskalniPrinter.NEPOSTOJECI)
+        BindOsnovniGrid()
+        isLoading = False
+        If Not radOnemogucen Then PostaviPraznogKupca()
+    End Sub
+
+    ''' <summary>
+    ''' The sale: the receipt, paid in full in the store's default way of payment, is saved as the till's retail
+    ''' invoice (classPOSKasa.SnimiRacunSync, as the touch till saves a bill) and printed on the till's fiscal
+    ''' device (the DOS text receipt is the one POSForm prints itself); then the next receipt starts empty.
+    ''' </summary>
+    Private Sub PrintProc()
+        If radOnemogucen OrElse GCC.DataSource Is Nothing OrElse CType(GCC.DataSource, DataTable).Rows.Count = 0 Then Exit Sub
+        Dim dtNP As DataTable = classNaciniPlacanja.VratiDefaultNacinPlacanja(myVS)
+        dtNP.Rows(0)("NP_RMZ_ID") = NewInt()
+        dtNP.Rows(0)("RMZ_UPLATA") = FMDec(CDec(colRMS_IZLAZMPV.SummaryItem.SummaryValue.ToString), 2)
+        dtNP.AcceptChanges()
+        Dim noviDok As String = ""
+        Dim clPOSK As New classPOSKasa
+        zagID = clPOSK.SnimiRacunSync(myKupac, CType(GCC.DataSource, DataTable).Copy, dtNP, GetKasa.Skladiste, GetKasa.Kasa, "", "", 0, CType(20 + myVS, VrsteDokumenata), 0, 0,
+                                      noviDok, gPOSSmjena, NullToPrazno(LookUpKomercijalist.EditValue), "", "", myKontakt, 0D, -1)
+        clPOSK.Dispose()
+        If zagID <= 0 Then Exit Sub
+        Dim strErr As String = ""
+        If FiskVrstaG = FiskalniPrinter.DOS Then PrintRacuna_DOS(noviDok, strErr, 0D)
+        If strErr <> "" Then ErrorMessage(strErr)
+        BindOsnovniGrid()
+        PostaviIznos(0D)
+        ClearSta(True)
+        PostaviPraznogKupca()
+    End Sub
+
+    Private Sub btnPrint_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPrint.ItemClick
+        PrintProc()
+    End Sub
+
+    ''' <summary>Enter leaves the code field, whose validation adds the line (txtSifra_Validated).</summary>
+    Private Sub txtSifra_KeyDown(sender As Object, e As KeyEventArgs) Handles txtSifra.KeyDown
+        If e.KeyCode = Keys.Enter Then SendKeys.Send("{tab}")
+    End Sub
+
     ''' <summary>A closed till frees MainForm's single instance, so the ribbon opens it again (as POSFormV3 does).</summary>
     Private Sub POSForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
         fPOSKasa = Nothing
