@@ -130,6 +130,30 @@ Public Class Store
                 Case "GKPrometSvega" : Return Promet(firma, CInt(ulaz("iVrsta")))
             End Select
         End If
+        ' A till's receipt (CloudRMPOS SaveZag): the server makes the header's id, which the receipt's lines and payments
+        ' take (kept as the invoices' lines); the invoice lines' read (PopulateGridFaktSta) gives those of one header.
+        If op.Contract = "ICloudRMPOS" AndAlso op.Name = "SaveZag" Then
+            SyncLock _lock
+                Dim ds = Kept(firma, "FaktSta", True)
+                Dim zag = If(_brojaci.ContainsKey(firma & "|RMZag"), _brojaci(firma & "|RMZag"), 0) + 1
+                _brojaci(firma & "|RMZag") = zag
+                Dim brojac = Math.Max(If(_brojaci.ContainsKey(firma & "|FaktSta"), _brojaci(firma & "|FaktSta"), 0), NajveciId(ds))
+                For Each t In {CType(ulaz("dtSta"), DataTable), CType(ulaz("dtNP"), DataTable)}.Where(Function(x) x IsNot Nothing).Select(Function(x) x.Copy())
+                    For Each r As DataRow In t.Rows
+                        r("RMZ_ID") = zag
+                    Next
+                    Spoji(ds, t, brojac, New Dictionary(Of String, Object))
+                Next
+                _brojaci(firma & "|FaktSta") = brojac
+                _poslaniKljuc = Nothing
+                Return New Dictionary(Of String, Object) From {{"", Napravi(op.ReturnType, "Result", ds, VrstaOperacije.Snimanje, zag)}}
+            End SyncLock
+        ElseIf op.Name = "PopulateGridFaktSta" AndAlso Kept(firma, "FaktSta", False) IsNot Nothing Then
+            SyncLock _lock
+                Dim pogled = NapraviPogled(Kept(firma, "FaktSta", False), "FaktSta", New List(Of KeyValuePair(Of String, Object)) From {New KeyValuePair(Of String, Object)("RMZ_ID", ulaz("ZagID"))}, Nothing)
+                Return New Dictionary(Of String, Object) From {{"", Napravi(op.ReturnType, "Result", pogled, VrstaOperacije.Citanje, Nothing)}}
+            End SyncLock
+        End If
         ' The values sent (not the ByRef ones, which come back): scalars filter a read or a delete, and a save of scalars alone keeps them.
         Dim povratni = op.Params.Where(Function(p) p.IsByRef).Select(Function(p) p.Name).ToList()
         Dim skalari = ulaz.Where(Function(p) Not povratni.Contains(p.Key) AndAlso p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) < 0 AndAlso p.Value IsNot Nothing AndAlso (TypeOf p.Value Is String OrElse p.Value.GetType().IsPrimitive OrElse TypeOf p.Value Is Decimal OrElse TypeOf p.Value Is Guid)).ToList()
