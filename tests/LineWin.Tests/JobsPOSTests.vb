@@ -54,12 +54,14 @@ Public Class JobsPOSTests
              {New Object() {2, "A1", "1.50", "1.71", "2.00", 1}, New Object() {2, "A2", "0.70", "0.85", "1.00", 1}})
         pisi("POS", "POSKasa", {"SPOS_KASA", "SPOS_SKLADISTE", "SPOS_UNOSPARTNERA", "SPOS_VRSTAKASE", "SPOS_KORISTESEKARTICE", "SPOS_ODABIRKOMERCIJALISTE",
                                 "SPOS_PROMJENESTA", "SPOS_IZGLEDSMJENE", "SPOS_REZIMSIFRABARKOD", "SPOS_CJENOVNIKSKACE", "SPOS_DIREKTNOPRINTANJE",
-                                "SPOS_UNOSPOPUSTADIREKTNO", "SPOS_NACINPRINTANJAOCISTI", "SPOS_NESASTAVLJAJSTAVKE", "SPOS_PRIMLJENIIZNOSNEMOZEBITINULA"},
-             {New Object() {1, 2, 2, 0, False, False, 0, 0, 0, True, False, True, False, False, False}})
+                                "SPOS_UNOSPOPUSTADIREKTNO", "SPOS_NACINPRINTANJAOCISTI", "SPOS_NESASTAVLJAJSTAVKE", "SPOS_PRIMLJENIIZNOSNEMOZEBITINULA",
+                                "SPOS_PORTZAKARTICE", "SPOS_PORTPRIMARNI", "SPOS_PORTSEKUNDARNI", "SPOS_DISPLAYPORT", "SPOS_PUMPEINPUT", "SPOS_PUMPEOUT",
+                                "SPOS_PUMPETOTALI", "SPOS_PUMPESONDE", "SPOS_VRSTAPRINTERA", "SPOS_BROJKOPIJA"},
+             {New Object() {1, 2, 2, 0, False, False, 0, 0, 0, True, False, True, False, False, False, "", "", "", "", "", "", "", "", 0, 0}})
         Return folder
     End Function
 
-    ' The code lists the program's start loads, then the firm and this machine's till (InicijalizacijaPosKase reads
+    ' The code lists and the documents' structure the program's start loads, then the firm and this machine's till (InicijalizacijaPosKase reads
     ' the store and till numbers that the till's parameters keep in the registry).
     Private Shared Sub Ucitaj()
         classSklad.QueueSklad(1)
@@ -70,8 +72,13 @@ Public Class JobsPOSTests
         classTarife.QueueTarife(1)
         classNaciniPlacanja.QueueNaciniPlacanja(1)
         classArtikal.QueueArtikli(1)
+        classArtikal.QueueArtikalBarkodovi(1)
+        classDrzaveKantoniOpcine.QueueDrzave(1)
+        classDrzaveKantoniOpcine.QueueKantoni(1)
+        classDrzaveKantoniOpcine.QueueGradovi(1)
         classCjenovnik.QueueSkladCijene_Stream(1)
         OsvjeziMojaFirma(gFirmaGUID)
+        If Not classRMOffLine.cachoRM_Created Then classRMOffLine.CreateStructure()
     End Sub
 
     ' The screen's Load as Windows Forms raises it when the (here hidden) main window shows its MDI child.
@@ -100,14 +107,14 @@ Public Class JobsPOSTests
     ' their document header, and a new screen (the program's reload of the stores from the server) lists both.
     <Fact>
     Public Sub DefinicijaSkladistaSavesTwoStoresAndWarnsOfAMissingName()
-        Ucitaj()
+        Assert.Equal(0, ZatvoriPoruke(AddressOf Ucitaj))
         Using f As New MainForm
             Dim sk = Otvori(Of SkladForm)(f, f.rpMP, f.btnMPDefinicijaSkladista)
-            Ucitana(sk)
+            Assert.Equal(0, ZatvoriPoruke(Sub() Ucitana(sk)))
             Assert.Equal(1, sk.GView.RowCount)
             Klik(sk.btnNovi)
             Assert.Equal(1, ZatvoriPoruke(Sub() Klik(sk.btnPrintaj)))
-            Assert.True(sk.xTC.Visible)
+            Assert.Equal(1, sk.GView.RowCount)
             sk.txtNazivSkladista.Text = "Prodavnica 2"
             sk.txtNaziv.Text = "Poslovnica Centar"
             sk.txtAdresa.Text = "Trg 2"
@@ -115,7 +122,7 @@ Public Class JobsPOSTests
             Klik(sk.btnNovi)
             sk.txtNazivSkladista.Text = "Prodavnica 3"
             Assert.Equal(0, ZatvoriPoruke(Sub() Klik(sk.btnPrintaj)))
-            Assert.False(sk.xTC.Visible)
+            Assert.Equal(3, sk.GView.RowCount)
             sk.Close()
 
             Dim ponovo = Otvori(Of SkladForm)(f, f.rpMP, f.btnMPDefinicijaSkladista)
@@ -144,22 +151,28 @@ Public Class JobsPOSTests
             rk.SetValue("ELPOSKasa", "1")
         End Using
         Try
-            Ucitaj()
-            InicijalizacijaPosKase()
+            Assert.Equal(0, ZatvoriPoruke(Sub()
+                                              Ucitaj()
+                                              InicijalizacijaPosKase()
+                                          End Sub))
+            Assert.Equal(2S, GetKasa.Skladiste)
             FiskVrstaG = FiskalniPrinter.DOS
             FiskOutG = racun
             Using f As New MainForm
                 Dim kasa = Otvori(Of POSForm)(f, f.rpMP, f.btnMPPOS)
-                Ucitana(kasa)
+                Assert.Equal(0, ZatvoriPoruke(Sub() Ucitana(kasa)))
                 GetType(Control).GetMethod("OnGotFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(kasa.txtSifra, New Object() {EventArgs.Empty})
                 Assert.Equal(1, ZatvoriPoruke(Sub() Unesi(kasa.txtSifra, "X9")))
-                Unesi(kasa.txtSifra, "A1")
-                kasa.ceKolicina.EditValue = 2D
-                Unesi(kasa.txtSifra, "A2")
+                Assert.Equal(0, ZatvoriPoruke(Sub()
+                                                  Unesi(kasa.txtSifra, "A1")
+                                                  kasa.ceKolicina.EditValue = 2D
+                                                  Unesi(kasa.txtSifra, "A2")
+                                              End Sub))
                 Dim stavke = CType(kasa.GCC.DataSource, DataTable)
                 Assert.Equal(2, stavke.Rows.Count)
                 Assert.Equal(FormatNumber(4D, 2), kasa.lblZbir.Text)
-                kasa.btnPrint.PerformClick()
+                ' The bar command as a person presses it (the stand-in bar item raises its ItemClick).
+                Assert.Equal(0, ZatvoriPoruke(Sub() kasa.btnPrint.GetType().GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(kasa.btnPrint, New Object() {Nothing})))
                 Dim zagID = Polje(Of Integer)(kasa, "zagID")
                 Assert.True(zagID > 0)
                 Assert.Equal(0, CType(kasa.GCC.DataSource, DataTable).Rows.Count)
