@@ -94,6 +94,24 @@ Public Class JobsPOSTests
         If Not e.Cancel Then GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(polje, New Object() {EventArgs.Empty})
     End Sub
 
+    ' The texts of the message boxes and modal windows an action opens (each closed), as ZatvoriPoruke closes them.
+    Private Shared Function Poruke(ByVal poziv As Action) As List(Of String)
+        Dim teksti As New List(Of String)
+        Dim skupi As Func(Of Control, String) = Function(c) c.Text & String.Concat(c.Controls.Cast(Of Control)().Select(Function(d) "/" & skupi(d)))
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim modalni = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(fm) fm.Modal)
+                                   If modalni Is Nothing Then Return
+                                   teksti.Add(skupi(modalni))
+                                   modalni.Close()
+                               End Sub
+            t.Start()
+            poziv()
+            t.Stop()
+        End Using
+        Return teksti
+    End Function
+
     Private Shared Function Polje(Of T)(ByVal f As Object, ByVal ime As String) As T
         Return CType(f.GetType().GetField(ime, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), T)
     End Function
@@ -163,16 +181,16 @@ Public Class JobsPOSTests
                 Assert.Equal(0, ZatvoriPoruke(Sub() Ucitana(kasa)))
                 GetType(Control).GetMethod("OnGotFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(kasa.txtSifra, New Object() {EventArgs.Empty})
                 Assert.Equal(1, ZatvoriPoruke(Sub() Unesi(kasa.txtSifra, "X9")))
-                Assert.Equal(0, ZatvoriPoruke(Sub()
-                                                  Unesi(kasa.txtSifra, "A1")
-                                                  kasa.ceKolicina.EditValue = 2D
-                                                  Unesi(kasa.txtSifra, "A2")
-                                              End Sub))
+                Assert.Empty(Poruke(Sub()
+                                        Unesi(kasa.txtSifra, "A1")
+                                        kasa.ceKolicina.EditValue = 2D
+                                        Unesi(kasa.txtSifra, "A2")
+                                    End Sub))
                 Dim stavke = CType(kasa.GCC.DataSource, DataTable)
                 Assert.Equal(2, stavke.Rows.Count)
                 Assert.Equal(FormatNumber(4D, 2), kasa.lblZbir.Text)
                 ' The bar command as a person presses it (the stand-in bar item raises its ItemClick).
-                Assert.Equal(0, ZatvoriPoruke(Sub() kasa.btnPrint.GetType().GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(kasa.btnPrint, New Object() {Nothing})))
+                Assert.Empty(Poruke(Sub() kasa.btnPrint.GetType().GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(kasa.btnPrint, New Object() {Nothing})))
                 Dim zagID = Polje(Of Integer)(kasa, "zagID")
                 Assert.True(zagID > 0)
                 Assert.Equal(0, CType(kasa.GCC.DataSource, DataTable).Rows.Count)
