@@ -162,7 +162,7 @@ Public Class JobsPOSTests
     <Fact>
     Public Sub POSTillSellsTwoArticlesAndWarnsOfAnUnknownCode()
         Const kljuc As String = "Software\lorneTra\LineWin"
-        Dim staraVrsta = FiskVrstaG, stariOut = FiskOutG
+        Dim staraVrsta = FiskVrstaG, stariOut = FiskOutG, stariIn = FiskInG
         Dim racun = Path.Combine(Path.GetTempPath(), "JobsPOS_" & Guid.NewGuid().ToString("N") & ".txt")
         Using rk = Registry.CurrentUser.CreateSubKey(kljuc)
             rk.SetValue("ELPOSProdavnica", "2")
@@ -176,6 +176,8 @@ Public Class JobsPOSTests
             Assert.Equal(2S, GetKasa.Skladiste)
             FiskVrstaG = FiskalniPrinter.DOS
             FiskOutG = racun
+            ' The DOS device's settings: 5 lines before the cut, no cutter, 40 characters, no drawer.
+            FiskInG = "5##40##"
             Using f As New MainForm
                 Dim kasa = Otvori(Of POSForm)(f, f.rpMP, f.btnMPPOS)
                 Assert.Equal(0, ZatvoriPoruke(Sub() Ucitana(kasa)))
@@ -194,9 +196,9 @@ Public Class JobsPOSTests
                 Dim zagID = Polje(Of Integer)(kasa, "zagID")
                 Assert.True(zagID > 0)
                 Assert.Equal(0, CType(kasa.GCC.DataSource, DataTable).Rows.Count)
-                Dim ispis = File.ReadAllText(racun)
-                Assert.Contains("Mlijeko", ispis)
-                Assert.Contains("Hljeb", ispis)
+                Dim ispis = File.ReadAllText(racun).ToUpperInvariant()
+                Assert.Contains("MLIJEKO", ispis)
+                Assert.Contains("HLJEB", ispis)
                 Dim snimljene = classRMSta.PopulateGridStaFakt(zagID)
                 Assert.Equal({"A1", "A2"}, snimljene.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("RMS_SIFRA"))).OrderBy(Function(s) s).ToArray())
                 Assert.Equal(4D, snimljene.Rows.Cast(Of DataRow)().Sum(Function(r) CDec(r("RMS_IZLAZMPV"))))
@@ -205,6 +207,7 @@ Public Class JobsPOSTests
         Finally
             FiskVrstaG = staraVrsta
             FiskOutG = stariOut
+            FiskInG = stariIn
             Registry.CurrentUser.OpenSubKey(kljuc, True)?.DeleteValue("ELPOSProdavnica", False)
             Registry.CurrentUser.OpenSubKey(kljuc, True)?.DeleteValue("ELPOSKasa", False)
             If File.Exists(racun) Then File.Delete(racun)
