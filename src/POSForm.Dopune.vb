@@ -713,8 +713,14 @@ Partial Public Class POSForm
         dtNP.AcceptChanges()
         Dim noviDok As String = ""
         Dim clPOSK As New classPOSKasa
-        zagID = clPOSK.SnimiRacunSync(myKupac, CType(GCC.DataSource, DataTable).Copy, dtNP, GetKasa.Skladiste, GetKasa.Kasa, "", "", 0, CType(20 + myVS, VrsteDokumenata), 0, 0,
-                                      noviDok, gPOSSmjena, NullToPrazno(LookUpKomercijalist.EditValue), "", "", myKontakt, 0D, -1)
+        ' With the till's local SQL Server (ELPOSLokalni) the receipt goes there, as the touch till saves it.
+        If POSKasaLokalniSQL Then
+            zagID = clPOSK.SnimiRacunSyncLokalniSQL(myKupac, CType(GCC.DataSource, DataTable).Copy, dtNP, GetKasa.Skladiste, GetKasa.Kasa, "", "", 0, CType(20 + myVS, VrsteDokumenata), 0, 0,
+                                                    noviDok, gPOSSmjena, NullToPrazno(LookUpKomercijalist.EditValue), New Guid(GetUser.UserID), 0, "", "", myKontakt, 0D, -1)
+        Else
+            zagID = clPOSK.SnimiRacunSync(myKupac, CType(GCC.DataSource, DataTable).Copy, dtNP, GetKasa.Skladiste, GetKasa.Kasa, "", "", 0, CType(20 + myVS, VrsteDokumenata), 0, 0,
+                                          noviDok, gPOSSmjena, NullToPrazno(LookUpKomercijalist.EditValue), "", "", myKontakt, 0D, -1)
+        End If
         clPOSK.Dispose()
         If zagID <= 0 Then Exit Sub
         Dim strErr As String = ""
@@ -728,6 +734,14 @@ Partial Public Class POSForm
 
     Private Sub btnPrint_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPrint.ItemClick
         PrintProc()
+    End Sub
+
+    Private Sub btnPreracunPopusta_Click(sender As Object, e As EventArgs) Handles btnPreracunPopusta.Click
+        PreracunPopustaNakonUnosaPotrosackeKartice()
+    End Sub
+
+    Private Sub btnLyonessReminder_Click(sender As Object, e As EventArgs) Handles btnLyonessReminder.Click
+        LyonessKarticaProc()
     End Sub
 
     ''' <summary>Enter leaves the code field, whose validation adds the line (txtSifra_Validated).</summary>

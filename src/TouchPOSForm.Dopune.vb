@@ -6,6 +6,7 @@ Partial Public Class TouchPOSForm
     Private mojPuniEkran As Boolean
 
     Public Sub New(ByVal PuniEkran As Boolean)
+        InitializeComponent()
         mojPuniEkran = PuniEkran
     End Sub
 
