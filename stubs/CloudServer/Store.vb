@@ -134,6 +134,30 @@ Public Class Store
                 Case "GKPrometSvega" : Return Promet(firma, CInt(ulaz("iVrsta")))
             End Select
         End If
+        ' A till's receipt (CloudRMPOS SaveZag): the server makes the header's id, which the receipt's lines and payments
+        ' take (kept as the invoices' lines); the invoice lines' read (PopulateGridFaktSta) gives those of one receipt.
+        If op.Contract = "ICloudRMPOS" AndAlso op.Name = "SaveZag" Then
+            SyncLock _lock
+                Dim ds = Kept(firma, "FaktSta", True)
+                Dim zag = If(_brojaci.ContainsKey(firma & "|RMZag"), _brojaci(firma & "|RMZag"), 0) + 1
+                _brojaci(firma & "|RMZag") = zag
+                Dim brojac = Math.Max(If(_brojaci.ContainsKey(firma & "|FaktSta"), _brojaci(firma & "|FaktSta"), 0), NajveciId(ds))
+                For Each t In {CType(ulaz("dtSta"), DataTable), CType(ulaz("dtNP"), DataTable)}.Where(Function(x) x IsNot Nothing).Select(Function(x) x.Copy())
+                    For Each r As DataRow In t.Rows
+                        r("RMZ_ID") = zag
+                    Next
+                    Spoji(ds, t, brojac, New Dictionary(Of String, Object))
+                Next
+                _brojaci(firma & "|FaktSta") = brojac
+                _poslaniKljuc = Nothing
+                Return New Dictionary(Of String, Object) From {{"", Napravi(op.ReturnType, "Result", ds, VrstaOperacije.Snimanje, zag)}}
+            End SyncLock
+        ElseIf op.Name = "PopulateGridFaktSta" AndAlso Kept(firma, "FaktSta", False) IsNot Nothing AndAlso Kept(firma, "FaktSta", False).Tables.Cast(Of DataTable)().Any(Function(t) t.Columns.Contains("RMZ_ID") AndAlso t.Select("RMZ_ID = " & CInt(ulaz("ZagID"))).Length > 0) Then
+            SyncLock _lock
+                Dim pogled = NapraviPogled(Kept(firma, "FaktSta", False), "FaktSta", New List(Of KeyValuePair(Of String, Object)) From {New KeyValuePair(Of String, Object)("RMZ_ID", ulaz("ZagID"))}, Nothing)
+                Return New Dictionary(Of String, Object) From {{"", Napravi(op.ReturnType, "Result", pogled, VrstaOperacije.Citanje, Nothing)}}
+            End SyncLock
+        End If
         ' A goods document's header (SaveZag's clZag) and line (SaveSta's clSta) are kept as rows of RMZag and RMSta;
         ' the invoices' reads give back the headers of one kind (VD), the lines of one header (ZagID), one header or line (Niz).
         If ulaz.ContainsKey("clZag") OrElse ulaz.ContainsKey("clSta") Then Return SnimiDokument(firma, op, If(ulaz.ContainsKey("clZag"), ulaz("clZag"), ulaz("clSta")), If(ulaz.ContainsKey("clZag"), "RMZag", "RMSta"))
