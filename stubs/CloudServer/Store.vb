@@ -128,6 +128,12 @@ Public Class Store
                 Case "BrisiNalog" : Return BrisiNalog(firma, Convert.ToString(ulaz("VN")), Convert.ToString(ulaz("Nalog")), CInt(ulaz("Godina")))
                 Case "GK_SS_NaloziReport_Byte" : Return StavkeNaloga(firma, Convert.ToString(ulaz("xNalozi")))
                 Case "GKPrometSvega" : Return Promet(firma, CInt(ulaz("iVrsta")))
+                ' The cards and the trial balances (Knjiga.vb).
+                Case "KarticeIzvjestajBrziByte", "KarticeIzvjestajBrziByteExt", "KarticeIzvjestajBrziPrometByte", "KontaPartneriIzvjestajByte" : Return Kartice(firma, op, ulaz)
+                Case "BrutoBilansReport", "BilansKupacaReport"
+                    Dim sirina = 0
+                    Dim odgovor = Bilans(firma, CDate(ulaz("OdDat")), CDate(ulaz("DoDat")), If(op.Name = "BilansKupacaReport", Convert.ToString(ulaz("TipPartnera")), Nothing), sirina)
+                    Return New Dictionary(Of String, Object) From {{"", odgovor}, {"Sirina", sirina}, {"sMessage", ""}}
             End Select
         End If
         ' The values sent (not the ByRef ones, which come back): scalars filter a read or a delete, and a save of scalars alone keeps them.

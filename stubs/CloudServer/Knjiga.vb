@@ -1,0 +1,125 @@
+' Stand-in cloud server: the general ledger's inquiries, computed from the ledger lines the program posted (family
+' GKStavke) and the account plan it saved (family Konta, K_TIPKONTA: 152 customers, 153 suppliers, 154 other
+' partners): the account and partner cards and the trial balances (of accounts, of customers or suppliers).
+Partial Public Class Store
+
+    ''' <summary>A copy of the kept ledger lines, and each saved account's type.</summary>
+    Private Function Knjizenja(firma As String, tipovi As Dictionary(Of String, String)) As List(Of DataRow)
+        SyncLock _lock
+            Dim konta = Kept(firma, "Konta", False)
+            If konta IsNot Nothing AndAlso konta.Tables.Count > 0 AndAlso konta.Tables(0).Columns.Contains("K_TIPKONTA") Then
+                For Each r As DataRow In konta.Tables(0).Rows
+                    tipovi(Convert.ToString(r("K_KONTO"))) = Convert.ToString(r("K_TIPKONTA"))
+                Next
+            End If
+            Dim ds = Kept(firma, "GKStavke", False)
+            If ds Is Nothing OrElse ds.Tables.Count = 0 Then Return New List(Of DataRow)
+            Return ds.Tables(0).Copy().Rows.Cast(Of DataRow)().ToList()
+        End SyncLock
+    End Function
+
+    Private Shared Function Iznos(r As DataRow, kolona As String) As Decimal
+        Return If(IsDBNull(r(kolona)), 0D, CDec(r(kolona)))
+    End Function
+
+    ''' <summary>
+    ''' A card (table BrzaKartica) for the period: "KarticeKonta" by account; "SaldoKontiKupaca", "SaldoKontiDobavljaca",
+    ''' "SaldoKontiOstali" by partner of the accounts of that type, "KupDob" by partner who is both customer and supplier
+    ''' (each with its accounts as the second group); KontaPartneriIzvjestajByte by account, then partner. The lists of
+    ''' accounts (nizKontaPLU, an account and those under it), partners and cost centres (comma-separated) narrow it;
+    ''' lines before the period are one opening row per group unless SamoTekuciPeriod; the Promet operation gives one
+    ''' row per group.
+    ''' </summary>
+    Private Function Kartice(firma As String, op As Operacija, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        Dim naziv = If(op.Name = "KontaPartneriIzvjestajByte", "KontaPartner", Convert.ToString(ulaz("nazivIzvjestaja")))
+        Dim od = CDate(ulaz("OdDatuma")).Date, doDat = CDate(ulaz("DoDatuma")).Date
+        Dim lista = Function(k As String) Convert.ToString(ulaz(k)).Split(","c, ";"c).Select(Function(s) s.Trim().Trim("'"c)).Where(Function(s) s <> "").ToList()
+        Dim konta = lista("nizKontaPLU"), partneri = lista("nizPartnera"), obrJed = lista("nizKonta_ObrJed_SIFRA")
+        Dim tipovi As New Dictionary(Of String, String)
+        Dim stavke = Knjizenja(firma, tipovi)
+        Dim tip = Function(r As DataRow) If(tipovi.ContainsKey(Convert.ToString(r("GKM_KONTO"))), tipovi(Convert.ToString(r("GKM_KONTO"))), Convert.ToString(r("K_TIPKONTA")))
+        Dim vrste As String() = Nothing
+        Select Case naziv
+            Case "SaldoKontiKupaca" : vrste = {"152"}
+            Case "SaldoKontiDobavljaca" : vrste = {"153"}
+            Case "SaldoKontiOstali" : vrste = {"154"}
+            Case "KupDob", "KontaPartner" : vrste = {"152", "153", "154"}
+        End Select
+        If vrste IsNot Nothing Then stavke = stavke.Where(Function(r) vrste.Contains(tip(r)) AndAlso Convert.ToString(r("GKM_PARTNER")) <> "").ToList()
+        If naziv = "KupDob" Then
+            Dim oba = stavke.GroupBy(Function(r) Convert.ToString(r("GKM_PARTNER"))).Where(Function(g) g.Any(Function(r) tip(r) = "152") AndAlso g.Any(Function(r) tip(r) = "153")).Select(Function(g) g.Key).ToList()
+            stavke = stavke.Where(Function(r) oba.Contains(Convert.ToString(r("GKM_PARTNER")))).ToList()
+        End If
+        stavke = stavke.Where(Function(r) (konta.Count = 0 OrElse konta.Any(Function(k) Convert.ToString(r("GKM_KONTO")).StartsWith(k))) AndAlso
+                                          (partneri.Count = 0 OrElse partneri.Contains(Convert.ToString(r("GKM_PARTNER")))) AndAlso
+                                          (obrJed.Count = 0 OrElse obrJed.Contains(Convert.ToString(r("GKM_OBRJED")))) AndAlso
+                                          CDate(r("GKM_DATNALOG")).Date <= doDat AndAlso (Not CBool(ulaz("SamoTekuciPeriod")) OrElse CDate(r("GKM_DATNALOG")).Date >= od)).ToList()
+        Dim t As New DataTable("BrzaKartica")
+        For Each k In {"ID", "RBR", "SIFRA", "GRUPA", "GRUPA2", "VN", "NALOG", "DATNALOG", "DOK", "DATDOK", "DPO", "OPIS", "OBRJED", "DUG", "POT", "SAL"}
+            t.Columns.Add(k, If({"ID", "RBR"}.Contains(k), GetType(Integer), If(k.StartsWith("DAT") OrElse k = "DPO", GetType(Date), If({"DUG", "POT", "SAL"}.Contains(k), GetType(Decimal), GetType(String)))))
+        Next
+        Dim kontoGrupa = Function(r As DataRow) Convert.ToString(r("GKM_KONTO")) & " - " & Convert.ToString(r("K_OPISKONTA"))
+        Dim partnerGrupa = Function(r As DataRow) Convert.ToString(r("GKM_PARTNER")) & " - " & Convert.ToString(r("PARTNER"))
+        Dim promet = op.Name = "KarticeIzvjestajBrziPrometByte"
+        For Each r In stavke.OrderBy(Function(x) CDate(x("GKM_DATNALOG")))
+            Dim sifra = Convert.ToString(r(If(vrste Is Nothing OrElse naziv = "KontaPartner", "GKM_KONTO", "GKM_PARTNER")))
+            Dim grupa = If(vrste Is Nothing OrElse naziv = "KontaPartner", kontoGrupa(r), partnerGrupa(r))
+            Dim grupa2 = If(vrste Is Nothing, "", If(naziv = "KontaPartner", partnerGrupa(r), kontoGrupa(r)))
+            Dim dug = Iznos(r, "GKM_DUGUJE"), pot = Iznos(r, "GKM_POTRAZUJE")
+            Dim pocetno = CDate(r("GKM_DATNALOG")).Date < od
+            Dim zbirni = If(promet OrElse pocetno, t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) CStr(x("GRUPA")) = grupa AndAlso CStr(x("GRUPA2")) = grupa2 AndAlso (promet OrElse CInt(x("ID")) = 0)), Nothing)
+            If zbirni IsNot Nothing Then
+                zbirni("DUG") = CDec(zbirni("DUG")) + dug : zbirni("POT") = CDec(zbirni("POT")) + pot : zbirni("SAL") = CDec(zbirni("DUG")) - CDec(zbirni("POT"))
+            ElseIf pocetno Then
+                t.Rows.Add(0, 0, sifra, grupa, grupa2, "", "", od, "", od, DBNull.Value, "Pocetno stanje", "", dug, pot, dug - pot)
+            Else
+                t.Rows.Add(r("GKM_ID"), 0, sifra, grupa, grupa2, r("GKM_VN"), r("GKM_NALOG"), r("GKM_DATNALOG"), r("GKM_DOK"), r("GKM_DATDOK"), r("GKM_DPO"), r("GKM_OPIS"), r("GKM_OBRJED"), dug, pot, dug - pot)
+            End If
+        Next
+        Dim odgovor As New DataSet("Izvjestaji1")
+        odgovor.Tables.Add(t)
+        Return New Dictionary(Of String, Object) From {{"", Napravi(op.ReturnType, "Result", odgovor, VrstaOperacije.Citanje, Nothing)}}
+    End Function
+
+    ''' <summary>
+    ''' The trial balance (table BrutoBilans) up to the period's end: per account (KLASA, DVA, TRI: its first one, two,
+    ''' three digits) or, given a partner account type, per partner of the accounts of that type (KLASA: the account);
+    ''' D1/P1/S1 before the period, D2/P2/S2 in it, D3/P3/S3 both.
+    ''' </summary>
+    Private Function Bilans(firma As String, od As Date, doDat As Date, tipPartnera As String, ByRef sirina As Integer) As DataSet
+        Dim t As New DataTable("BrutoBilans")
+        For Each k In {"KLASA", "DVA", "TRI", "KONTO", "NAZIV"}
+            t.Columns.Add(k)
+        Next
+        For Each k In {"D1", "P1", "S1", "D2", "P2", "S2", "D3", "P3", "S3"}
+            t.Columns.Add(k, GetType(Decimal)).DefaultValue = 0D
+        Next
+        Dim tipovi As New Dictionary(Of String, String)
+        For Each r In Knjizenja(firma, tipovi).Where(Function(x) CDate(x("GKM_DATNALOG")).Date <= doDat.Date)
+            Dim konto = Convert.ToString(r("GKM_KONTO"))
+            Dim tip = If(tipovi.ContainsKey(konto), tipovi(konto), Convert.ToString(r("K_TIPKONTA")))
+            If tipPartnera IsNot Nothing AndAlso (tip <> tipPartnera OrElse Convert.ToString(r("GKM_PARTNER")) = "") Then Continue For
+            Dim sifra = If(tipPartnera Is Nothing, konto, Convert.ToString(r("GKM_PARTNER")))
+            Dim red = t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) CStr(x("KONTO")) = sifra)
+            If red Is Nothing Then
+                red = t.NewRow()
+                red("KLASA") = If(tipPartnera Is Nothing, konto.Substring(0, 1), konto) : red("DVA") = If(tipPartnera Is Nothing, Left(konto, 2), konto) : red("TRI") = If(tipPartnera Is Nothing, Left(konto, 3), konto)
+                red("KONTO") = sifra : red("NAZIV") = r(If(tipPartnera Is Nothing, "K_OPISKONTA", "PARTNER"))
+                t.Rows.Add(red)
+                sirina = Math.Max(sirina, konto.Length)
+            End If
+            Dim u = If(CDate(r("GKM_DATNALOG")).Date < od.Date, "1", "2")
+            red("D" & u) = CDec(red("D" & u)) + Iznos(r, "GKM_DUGUJE") : red("P" & u) = CDec(red("P" & u)) + Iznos(r, "GKM_POTRAZUJE")
+        Next
+        For Each red As DataRow In t.Rows
+            red("D3") = CDec(red("D1")) + CDec(red("D2")) : red("P3") = CDec(red("P1")) + CDec(red("P2"))
+            For Each u In {"1", "2", "3"}
+                red("S" & u) = CDec(red("D" & u)) - CDec(red("P" & u))
+            Next
+        Next
+        Dim odgovor As New DataSet("RMIzvjestaji")
+        odgovor.Tables.Add(t)
+        Return odgovor
+    End Function
+
+End Class

@@ -1,0 +1,207 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports LineWin
+
+' The general ledger's inquiries as the program runs them: orders posted through the journal's own save, the
+' inquiry opened from its ribbon item for a period, and the report it builds from the stand-in cloud server's answer
+' (stubs/CloudServer/Knjiga.vb computes the cards and balances from the kept lines).
+Public Class JobsGKUpitTests
+    Implements IDisposable
+
+    Private server As CloudServer.Server
+
+    Public Sub New()
+        Prijavi()
+        server = StandInServer()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        server.Stop()
+    End Sub
+
+    ''' <summary>Clicks the command and gives the MDI screen it opened, with its Load raised (under Mono an MDI child of a main window that is not shown never gets it).</summary>
+    Private Shared Function Prikazi(Of T As Form)(ByVal f As MainForm, ByVal komanda As Object) As T
+        Dim forma = Otvori(Of T)(f, f.rpGK, komanda)
+        GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(forma, New Object() {EventArgs.Empty})
+        Return forma
+    End Function
+
+    ''' <summary>Clicks Print and closes the preview it opened.</summary>
+    Private Shared Sub PrintOtvaraPregled(ByVal dugme As Control)
+        Dim prije = Application.OpenForms.Count
+        Klik(dugme)
+        Assert.Equal(prije + 1, Application.OpenForms.Count)
+        Application.OpenForms.Cast(Of Form)().Last().Close()
+    End Sub
+
+    ''' <summary>Builds the screen's report; a message box it shows (a service error) is closed and fails the test with its text.</summary>
+    Private Shared Function Izvjestaj(ByVal napravi As Func(Of DevExpress.XtraReports.UI.XtraReport)) As DevExpress.XtraReports.UI.XtraReport
+        Dim r As DevExpress.XtraReports.UI.XtraReport = Nothing
+        Dim tekstovi As New List(Of String)
+        Dim zatvoreni As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim f = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal AndAlso Not zatvoreni.Contains(x))
+                                   If f Is Nothing Then Exit Sub
+                                   zatvoreni.Add(f)
+                                   tekstovi.Add(String.Join(" | ", f.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(p) p.FieldType Is GetType(String)).Select(Function(p) CStr(p.GetValue(f)))))
+                                   f.Close()
+                               End Sub
+            t.Start()
+            r = napravi()
+            t.Stop()
+        End Using
+        Assert.True(tekstovi.Count = 0, String.Join(Environment.NewLine, tekstovi))
+        Return r
+    End Function
+
+    Private Shared ReadOnly Godina As Integer = Now.Year
+
+    ''' <summary>
+    ''' The accounts (2110 customers 152, 4320 suppliers 153, 2400 other partners 154, 5010 and 6110) saved through
+    ''' classKonta.Snimi, the partners P1, P2, P3, and three orders posted through the journal's own synchronous save: 10-5 on 5 January
+    ''' (2110 P1 50, 2400 P3 70 / 6110 120), 10-3 on 1 March (2110 P1 300, 2110 P2 200 / 6110 500), 10-4 on 10 March
+    ''' (5010 150 / 4320 P1 150: P1 is customer and supplier).
+    ''' </summary>
+    Private Shared Sub NaloziSPartnerima()
+        classKonta.QueueKonta(1)
+        For Each k In {({"2110", "Kupci u zemlji", "152"}), ({"4320", "Dobavljaci u zemlji", "153"}), ({"2400", "Ostala potrazivanja", "154"}), ({"5010", "Troskovi materijala", ""}), ({"6110", "Prihodi od prodaje", ""})}
+            If classKonta.cacheKonta.Rows.Find(k(0)) IsNot Nothing Then Continue For
+            Dim r = classKonta.cacheKonta.NewRow()
+            r("K_KONTO") = k(0) : r("K_OPISKONTA") = k(1) : r("K_TIPKONTA") = If(k(2) = "", CObj(DBNull.Value), CInt(k(2)))
+            classKonta.Snimi(True, r)
+        Next
+        Assert.True(SacekajDok(Function()
+                                   classKonta.QueueKonta(1)
+                                   Return classKonta.cacheKonta.Rows.Find("6110") IsNot Nothing
+                               End Function))
+        ' The partners, saved through the partner list's own service-client save and read into the cache as the start does.
+        classPartneri.QueuePartneri(1)
+        For Each p In {({"P1", "Kupac Jedan"}), ({"P2", "Kupac Dva"}), ({"P3", "Ostali Tri"})}
+            If classPartneri.cachePartneri.Rows.Find(p(0)) IsNot Nothing Then Continue For
+            Dim r = classPartneri.cachePartneri.NewRow
+            r("P_SIFRA") = p(0) : r("P_NAZIV") = p(1) : r("P_TIP") = 254 : r("P_Aktivno") = 1
+            Dim cp As New classPartneri()
+            cp.SnimiAsync(True, r)
+            Assert.True(SacekajDok(Function()
+                                       classPartneri.QueuePartneri(1)
+                                       Return classPartneri.cachePartneri.Rows.Find(p(0)) IsNot Nothing
+                                   End Function))
+        Next
+        classGKDnevni.cachoGKMaster_CreateStructure()
+        Dim t = classGKDnevni.cachoGKMaster.Clone()
+        For Each s In {({"5", "1", "5", "2110", "P1", "Kupac Jedan", "152", "50", "0"}), ({"5", "1", "5", "2400", "P3", "Ostali Tri", "154", "70", "0"}), ({"5", "1", "5", "6110", "", "", "", "0", "120"}),
+                       ({"3", "3", "1", "2110", "P1", "Kupac Jedan", "152", "300", "0"}), ({"3", "3", "1", "2110", "P2", "Kupac Dva", "152", "200", "0"}), ({"3", "3", "1", "6110", "", "", "", "0", "500"}),
+                       ({"4", "3", "10", "5010", "", "", "", "150", "0"}), ({"4", "3", "10", "4320", "P1", "Kupac Jedan", "153", "0", "150"})}
+            Dim r = t.NewRow()
+            Dim datum = New Date(Godina, CInt(s(1)), CInt(s(2)))
+            r("GKM_ID") = -t.Rows.Count - 1
+            r("GKM_VN") = "10" : r("GKM_NALOG") = s(0) : r("GKM_DATNALOG") = datum : r("GKM_GODINA") = CShort(Godina)
+            r("GKM_KONTO") = s(3) : r("K_OPISKONTA") = classKonta.cacheKonta.Rows.Find(s(3))("K_OPISKONTA") : r("K_TIPKONTA") = If(s(6) = "", CObj(DBNull.Value), s(6))
+            r("GKM_PARTNER") = s(4) : r("PARTNER") = s(5)
+            r("GKM_DOK") = "DOK-" & s(0) : r("GKM_DATDOK") = datum : r("GKM_OPIS") = "Nalog " & s(0)
+            r("GKM_DUGUJE") = CDec(s(7)) : r("GKM_POTRAZUJE") = CDec(s(8))
+            t.Rows.Add(r)
+            Dim poruka As String = String.Empty
+            Dim snimi As New classSnimiGKDnevni(True, Drow_DS(r, False))
+            snimi.SnimiStakvuSync(poruka)
+            Assert.Equal("", poruka)
+        Next
+    End Sub
+
+    ''' <summary>Sets the inquiry's period: 1 February to 31 December (the January order is the opening balance).</summary>
+    Private Shared Sub Period(ByVal od As DevExpress.XtraEditors.DateEdit, ByVal [do] As DevExpress.XtraEditors.DateEdit)
+        od.EditValue = New Date(Godina, 2, 1)
+        [do].EditValue = New Date(Godina, 12, 31)
+    End Sub
+
+    <Fact>
+    Public Sub SaldoKontaShowsTheCardOfAccountsAndOfEachKindOfPartnerForThePeriod()
+        NaloziSPartnerima()
+        Using f As New MainForm
+            ' item, myPosiljalac, title, (group code, saldo) per row of the card
+            For Each par In {Tuple.Create(CObj(f.GKKarticeKonta), "0", "Kartice konta", {"2110:50", "2110:300", "2110:200"}),
+                             Tuple.Create(CObj(f.gkKupciSaldoKonti), "1", "Saldo konti kupaca", {"P1:50", "P1:300", "P2:200"}),
+                             Tuple.Create(CObj(f.gkDobavljaciSaldoKonti), "2", "Saldo konti dobavljaca", {"P1:-150"}),
+                             Tuple.Create(CObj(f.gkOstaliSaldoKonti), "3", "Saldo konti ostalih", {"P3:70"}),
+                             Tuple.Create(CObj(f.GKPartnerKonto), "5", "Partner - konto", {"2110:50", "2110:300", "2110:200", "2400:70", "4320:-150"}),
+                             Tuple.Create(CObj(f.GKKupacDobavljac), "7", "Kupci - dobavljaci", {"P1:50", "P1:300", "P1:-150"})}
+                Dim s = Prikazi(Of GKUpitnaSaldoKonta)(f, par.Item1)
+                Try
+                    Assert.Equal(par.Item2, s.myPosiljalac)
+                    Assert.Equal(par.Item3, s.Text)
+                    Period(s.deOdDatum, s.deDoDatum)
+                    If par.Item2 = "0" Then s.txtKonta.Text = "2110"
+                    Using r = Izvjestaj(AddressOf s.NapraviIzvjestaj)
+                        Dim kartica = CType(r.DataSource, DataTable)
+                        Assert.Equal(par.Item4.OrderBy(Function(x) x), kartica.Rows.Cast(Of DataRow)().Select(Function(x) CStr(x("SIFRA")) & ":" & CDec(x("SAL")).ToString("0", Globalization.CultureInfo.InvariantCulture)).OrderBy(Function(x) x))
+                        If par.Item2 = "0" Then
+                            ' The opening balance first, then the period's lines; the running balance ends at the account's saldo.
+                            Assert.Equal("Pocetno stanje", kartica.Rows(0)("OPIS"))
+                            Assert.Equal(550D, CDec(kartica.Rows(2)("SAL2")))
+                        End If
+                    End Using
+                    If par.Item2 = "0" Then
+                        ' An empty period is taken as this year up to today (the screen's own default), then Print opens the preview.
+                        s.deOdDatum.EditValue = Nothing
+                        s.deDoDatum.EditValue = Nothing
+                        PrintOtvaraPregled(s.btnPrintaj)
+                        Assert.Equal(New Date(Godina, 1, 1), CDate(s.deOdDatum.EditValue))
+                    End If
+                Finally
+                    s.Close()
+                    s.Dispose()
+                End Try
+            Next
+        End Using
+    End Sub
+
+    ''' <summary>A balance row as "code:D1/P1:D2/P2:S3" (before the period, in it, the final saldo).</summary>
+    Private Shared Function Stanja(ByVal t As DataTable) As IEnumerable(Of String)
+        Dim n = Function(r As DataRow, k As String) CDec(r(k)).ToString("0", Globalization.CultureInfo.InvariantCulture)
+        Return t.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("KONTO")) & ":" & n(r, "D1") & "/" & n(r, "P1") & ":" & n(r, "D2") & "/" & n(r, "P2") & ":" & n(r, "S3")).OrderBy(Function(x) x)
+    End Function
+
+    <Fact>
+    Public Sub BrutoBilansBalancesTheAccountsAndTheCustomersOrSuppliersForThePeriod()
+        NaloziSPartnerima()
+        Using f As New MainForm
+            For Each par In {Tuple.Create(CObj(f.GKBrutoBilans), 0, "Bruto bilans"), Tuple.Create(CObj(f.gkKUpaciBilansKupaca), 101, "Bilans kupaca"),
+                             Tuple.Create(CObj(f.gkDobavljaciBilansDobavljaca), 102, "Bilans dobavljaca"), Tuple.Create(CObj(f.gkPDVPrijava), 1, "PDV prijava")}
+                Dim b = Prikazi(Of GKBrutoBilansForm)(f, par.Item1)
+                Try
+                    Assert.Equal(par.Item2, b.myPodVrsta)
+                    Assert.Equal(par.Item3, b.Text)
+                    Period(b.deOdDatum, b.deDoDatum)
+                    Select Case par.Item2
+                        Case 0
+                            Using r = CType(Izvjestaj(AddressOf b.NapraviIzvjestaj), GKBrutoBilans)
+                                Dim bilans = r.RmIzvjestaji1.Tables("BrutoBilans")
+                                Assert.Equal({"2110:50/0:500/0:550", "2400:70/0:0/0:70", "4320:0/0:0/150:-150", "5010:0/0:150/0:150", "6110:0/120:0/500:-620"}, Stanja(bilans))
+                                Assert.Equal(770D, bilans.Rows.Cast(Of DataRow)().Sum(Function(x) CDec(x("D3"))))
+                                Assert.Equal(770D, bilans.Rows.Cast(Of DataRow)().Sum(Function(x) CDec(x("P3"))))
+                                Assert.Equal("2", bilans.Select("KONTO = '2110'")(0)("KLASA"))
+                            End Using
+                            ' An empty period is taken as this year up to today (the screen's own default), then Print opens the preview.
+                            b.deOdDatum.EditValue = Nothing
+                            b.deDoDatum.EditValue = Nothing
+                            PrintOtvaraPregled(b.btnPrintaj)
+                            Assert.Equal(New Date(Godina, 1, 1), CDate(b.deOdDatum.EditValue))
+                        Case 101, 102
+                            Assert.Equal("Sortiraj po saldu", b.chkSvakiPosebno.Text)
+                            Using r = CType(Izvjestaj(AddressOf b.NapraviIzvjestaj), GKBilansKupaca)
+                                Assert.Equal(If(par.Item2 = 101, {"P1:50/0:300/0:350", "P2:0/0:200/0:200"}, {"P1:0/0:0/150:-150"}), Stanja(r.RmIzvjestaji1.Tables(0)))
+                            End Using
+                        Case 1
+                            ' The VAT return asks for the return's number in place of the cost centres.
+                            Assert.Equal("Broj", b.lblObrJed.Text)
+                    End Select
+                Finally
+                    b.Close()
+                    b.Dispose()
+                End Try
+            Next
+        End Using
+    End Sub
+
+End Class
