@@ -86,7 +86,7 @@ Partial Public Class Store
     ''' three digits) or, given a partner account type, per partner of the accounts of that type (KLASA: the account);
     ''' D1/P1/S1 before the period, D2/P2/S2 in it, D3/P3/S3 both.
     ''' </summary>
-    Private Function Bilans(firma As String, od As Date, doDat As Date, tipPartnera As String, ByRef sirina As Integer) As DataSet
+    Private Function Bilans(firma As String, od As Date, doDat As Date, tipPartnera As String, ByRef sirina As Integer, Optional vrsteNaloga As String = "") As DataSet
         Dim t As New DataTable("BrutoBilans")
         For Each k In {"KLASA", "DVA", "TRI", "KONTO", "NAZIV"}
             t.Columns.Add(k)
@@ -95,7 +95,9 @@ Partial Public Class Store
             t.Columns.Add(k, GetType(Decimal)).DefaultValue = 0D
         Next
         Dim tipovi As New Dictionary(Of String, String)
-        For Each r In Knjizenja(firma, tipovi).Where(Function(x) CDate(x("GKM_DATNALOG")).Date <= doDat.Date)
+        ' The order types ("'10','20'", GKPrometNaloga): only their lines.
+        Dim vn = vrsteNaloga.Split(","c).Select(Function(x) x.Trim().Trim("'"c)).Where(Function(x) x <> "").ToList()
+        For Each r In Knjizenja(firma, tipovi).Where(Function(x) CDate(x("GKM_DATNALOG")).Date <= doDat.Date AndAlso (vn.Count = 0 OrElse vn.Contains(Convert.ToString(x("GKM_VN")))))
             Dim konto = Convert.ToString(r("GKM_KONTO"))
             Dim tip = If(tipovi.ContainsKey(konto), tipovi(konto), Convert.ToString(r("K_TIPKONTA")))
             If tipPartnera IsNot Nothing AndAlso (tip <> tipPartnera OrElse Convert.ToString(r("GKM_PARTNER")) = "") Then Continue For
@@ -118,6 +120,46 @@ Partial Public Class Store
             Next
         Next
         Dim odgovor As New DataSet("RMIzvjestaji")
+        odgovor.Tables.Add(t)
+        Return odgovor
+    End Function
+
+    ''' <summary>
+    ''' The cash book of one cash account for the period (Report_BlagajnickiIzvjestajPeriod): its lines (receipts are the
+    ''' debit, payments the credit) of the cost centre ("%": all), the balance before the period, and the account.
+    ''' </summary>
+    Private Function Blagajna(firma As String, konto As String, od As Date, doDat As Date, obrJed As String) As DataSet
+        Dim stavke As New DataTable("BlagIzvjestajDT"), prije As New DataTable("Prethodno"), racun As New DataTable("Konto")
+        stavke.Columns.Add("RBR", GetType(Integer)) : stavke.Columns.Add("DATUM", GetType(Date)) : stavke.Columns.Add("NALOG") : stavke.Columns.Add("OPIS")
+        stavke.Columns.Add("PRIMITAK", GetType(Decimal)) : stavke.Columns.Add("IZDATAK", GetType(Decimal))
+        prije.Columns.Add("DUG", GetType(Decimal)) : prije.Columns.Add("POT", GetType(Decimal))
+        racun.Columns.Add("K_KONTO") : racun.Columns.Add("K_OPISKONTA")
+        Dim dug = 0D, pot = 0D
+        For Each r In Knjizenja(firma, New Dictionary(Of String, String)).Where(Function(x) Convert.ToString(x("GKM_KONTO")) = konto AndAlso (obrJed = "%" OrElse obrJed = "" OrElse Convert.ToString(x("GKM_OBRJED")) = obrJed)).OrderBy(Function(x) CDate(x("GKM_DATNALOG")))
+            Dim datum = CDate(r("GKM_DATNALOG")).Date
+            If datum > doDat.Date Then Continue For
+            If racun.Rows.Count = 0 Then racun.Rows.Add(konto, r("K_OPISKONTA"))
+            If datum < od.Date Then
+                dug += Iznos(r, "GKM_DUGUJE") : pot += Iznos(r, "GKM_POTRAZUJE")
+            Else
+                stavke.Rows.Add(stavke.Rows.Count + 1, datum, r("GKM_VN") & "-" & r("GKM_NALOG"), r("GKM_OPIS"), Iznos(r, "GKM_DUGUJE"), Iznos(r, "GKM_POTRAZUJE"))
+            End If
+        Next
+        prije.Rows.Add(dug, pot)
+        Dim odgovor As New DataSet("Izvjestaji1")
+        odgovor.Tables.Add(stavke) : odgovor.Tables.Add(prije) : odgovor.Tables.Add(racun)
+        Return odgovor
+    End Function
+
+    ''' <summary>The opening state of a year (GK_SS_PocStanje_Byte): each account's and partner's balance of the earlier years' lines.</summary>
+    Private Function PocetnoStanje(firma As String, godina As Integer) As DataSet
+        Dim t As New DataTable("PocetnoStanje")
+        t.Columns.Add("KONTO") : t.Columns.Add("NAZIV") : t.Columns.Add("PARTNER") : t.Columns.Add("DUGUJE", GetType(Decimal)) : t.Columns.Add("POTRAZUJE", GetType(Decimal))
+        For Each g In Knjizenja(firma, New Dictionary(Of String, String)).Where(Function(x) CDate(x("GKM_DATNALOG")).Year < godina).GroupBy(Function(x) Convert.ToString(x("GKM_KONTO")) & "|" & Convert.ToString(x("GKM_PARTNER"))).OrderBy(Function(x) x.Key)
+            Dim saldo = g.Sum(Function(x) Iznos(x, "GKM_DUGUJE") - Iznos(x, "GKM_POTRAZUJE"))
+            If saldo <> 0D Then t.Rows.Add(g.First()("GKM_KONTO"), g.First()("K_OPISKONTA"), g.First()("GKM_PARTNER"), Math.Max(saldo, 0D), Math.Max(-saldo, 0D))
+        Next
+        Dim odgovor As New DataSet("Nalozi")
         odgovor.Tables.Add(t)
         Return odgovor
     End Function

@@ -130,10 +130,12 @@ Public Class Store
                 Case "GKPrometSvega" : Return Promet(firma, CInt(ulaz("iVrsta")))
                 ' The cards and the trial balances (Knjiga.vb).
                 Case "KarticeIzvjestajBrziByte", "KarticeIzvjestajBrziByteExt", "KarticeIzvjestajBrziPrometByte", "KontaPartneriIzvjestajByte" : Return Kartice(firma, op, ulaz)
-                Case "BrutoBilansReport", "BilansKupacaReport"
+                Case "BrutoBilansReport", "BilansKupacaReport", "GKPrometNaloga"
                     Dim sirina = 0
-                    Dim odgovor = Bilans(firma, CDate(ulaz("OdDat")), CDate(ulaz("DoDat")), If(op.Name = "BilansKupacaReport", Convert.ToString(ulaz("TipPartnera")), Nothing), sirina)
+                    Dim odgovor = Bilans(firma, CDate(ulaz("OdDat")), CDate(ulaz("DoDat")), If(op.Name = "BilansKupacaReport", Convert.ToString(ulaz("TipPartnera")), Nothing), sirina, If(op.Name = "GKPrometNaloga", Convert.ToString(ulaz("NizVN")), ""))
                     Return New Dictionary(Of String, Object) From {{"", odgovor}, {"Sirina", sirina}, {"sMessage", ""}}
+                Case "Report_BlagajnickiIzvjestajPeriod" : Return New Dictionary(Of String, Object) From {{"", Blagajna(firma, Convert.ToString(ulaz("Konto")), CDate(ulaz("OdDat")), CDate(ulaz("DoDat")), Convert.ToString(ulaz("ObrJedID")))}}
+                Case "GK_SS_PocStanje_Byte" : If CInt(ulaz("iVrsta")) = 1 Then Return New Dictionary(Of String, Object) From {{"", Zip.Spakuj(PocetnoStanje(firma, CInt(Val(ulaz("xGodina")))))}, {"sMessage", ""}}
             End Select
         End If
         ' The values sent (not the ByRef ones, which come back): scalars filter a read or a delete, and a save of scalars alone keeps them.

@@ -56,16 +56,10 @@ Public Class JobsGKUpitTests
     End Function
 
     Private Shared ReadOnly Godina As Integer = Now.Year
-
-    ''' <summary>
-    ''' The accounts (2110 customers 152, 4320 suppliers 153, 2400 other partners 154, 5010 and 6110) saved through
-    ''' classKonta.Snimi, the partners P1, P2, P3, and three orders posted through the journal's own synchronous save: 10-5 on 5 January
-    ''' (2110 P1 50, 2400 P3 70 / 6110 120), 10-3 on 1 March (2110 P1 300, 2110 P2 200 / 6110 500), 10-4 on 10 March
-    ''' (5010 150 / 4320 P1 150: P1 is customer and supplier).
-    ''' </summary>
-    Private Shared Sub NaloziSPartnerima()
+    ''' <summary>The accounts (code, name, type: 151 cash, 152 customers, 153 suppliers, 154 other partners) saved through classKonta.Snimi.</summary>
+    Private Shared Sub Konta(ParamArray konta As String()())
         classKonta.QueueKonta(1)
-        For Each k In {({"2110", "Kupci u zemlji", "152"}), ({"4320", "Dobavljaci u zemlji", "153"}), ({"2400", "Ostala potrazivanja", "154"}), ({"5010", "Troskovi materijala", ""}), ({"6110", "Prihodi od prodaje", ""})}
+        For Each k In konta
             If classKonta.cacheKonta.Rows.Find(k(0)) IsNot Nothing Then Continue For
             Dim r = classKonta.cacheKonta.NewRow()
             r("K_KONTO") = k(0) : r("K_OPISKONTA") = k(1) : r("K_TIPKONTA") = If(k(2) = "", CObj(DBNull.Value), CInt(k(2)))
@@ -73,9 +67,42 @@ Public Class JobsGKUpitTests
         Next
         Assert.True(SacekajDok(Function()
                                    classKonta.QueueKonta(1)
-                                   Return classKonta.cacheKonta.Rows.Find("6110") IsNot Nothing
+                                   Return konta.All(Function(k) classKonta.cacheKonta.Rows.Find(k(0)) IsNot Nothing)
                                End Function))
-        ' The partners, saved through the partner list's own service-client save and read into the cache as the start does.
+    End Sub
+
+    ''' <summary>Ledger lines (VN, order, year, month, day, account, partner, partner's name, debit, credit) posted through the journal's own synchronous save.</summary>
+    Private Shared Sub Knjizi(ParamArray stavke As String()())
+        classGKDnevni.cachoGKMaster_CreateStructure()
+        Dim t = classGKDnevni.cachoGKMaster.Clone()
+        For Each s In stavke
+            Dim r = t.NewRow()
+            Dim datum = New Date(CInt(s(2)), CInt(s(3)), CInt(s(4)))
+            Dim konto = classKonta.cacheKonta.Rows.Find(s(5))
+            r("GKM_ID") = -t.Rows.Count - 1
+            r("GKM_VN") = s(0) : r("GKM_NALOG") = s(1) : r("GKM_DATNALOG") = datum : r("GKM_GODINA") = CShort(datum.Year)
+            r("GKM_KONTO") = s(5) : r("K_OPISKONTA") = konto("K_OPISKONTA") : r("K_TIPKONTA") = If(IsDBNull(konto("K_TIPKONTA")), CObj(DBNull.Value), CStr(konto("K_TIPKONTA")))
+            r("GKM_PARTNER") = s(6) : r("PARTNER") = s(7)
+            r("GKM_DOK") = "DOK-" & s(1) : r("GKM_DATDOK") = datum : r("GKM_OPIS") = "Nalog " & s(0) & "-" & s(1)
+            r("GKM_DUGUJE") = CDec(s(8)) : r("GKM_POTRAZUJE") = CDec(s(9))
+            t.Rows.Add(r)
+            Dim poruka As String = String.Empty
+            Dim snimi As New classSnimiGKDnevni(True, Drow_DS(r, False))
+            snimi.SnimiStakvuSync(poruka)
+            Assert.Equal("", poruka)
+        Next
+    End Sub
+
+    Private Shared ReadOnly G As String = CStr(Now.Year)
+
+    ''' <summary>
+    ''' The accounts 2110 (customers), 4320 (suppliers), 2400 (other partners), 5010 and 6110, the partners P1, P2, P3
+    ''' (saved through the partner list's own save), and three orders: 10-5 on 5 January (2110 P1 50, 2400 P3 70 / 6110
+    ''' 120), 10-3 on 1 March (2110 P1 300, 2110 P2 200 / 6110 500), 10-4 on 10 March (5010 150 / 4320 P1 150: P1 is
+    ''' customer and supplier).
+    ''' </summary>
+    Private Shared Sub NaloziSPartnerima()
+        Konta({"2110", "Kupci u zemlji", "152"}, {"4320", "Dobavljaci u zemlji", "153"}, {"2400", "Ostala potrazivanja", "154"}, {"5010", "Troskovi materijala", ""}, {"6110", "Prihodi od prodaje", ""})
         classPartneri.QueuePartneri(1)
         For Each p In {({"P1", "Kupac Jedan"}), ({"P2", "Kupac Dva"}), ({"P3", "Ostali Tri"})}
             If classPartneri.cachePartneri.Rows.Find(p(0)) IsNot Nothing Then Continue For
@@ -88,25 +115,17 @@ Public Class JobsGKUpitTests
                                        Return classPartneri.cachePartneri.Rows.Find(p(0)) IsNot Nothing
                                    End Function))
         Next
-        classGKDnevni.cachoGKMaster_CreateStructure()
-        Dim t = classGKDnevni.cachoGKMaster.Clone()
-        For Each s In {({"5", "1", "5", "2110", "P1", "Kupac Jedan", "152", "50", "0"}), ({"5", "1", "5", "2400", "P3", "Ostali Tri", "154", "70", "0"}), ({"5", "1", "5", "6110", "", "", "", "0", "120"}),
-                       ({"3", "3", "1", "2110", "P1", "Kupac Jedan", "152", "300", "0"}), ({"3", "3", "1", "2110", "P2", "Kupac Dva", "152", "200", "0"}), ({"3", "3", "1", "6110", "", "", "", "0", "500"}),
-                       ({"4", "3", "10", "5010", "", "", "", "150", "0"}), ({"4", "3", "10", "4320", "P1", "Kupac Jedan", "153", "0", "150"})}
-            Dim r = t.NewRow()
-            Dim datum = New Date(Godina, CInt(s(1)), CInt(s(2)))
-            r("GKM_ID") = -t.Rows.Count - 1
-            r("GKM_VN") = "10" : r("GKM_NALOG") = s(0) : r("GKM_DATNALOG") = datum : r("GKM_GODINA") = CShort(Godina)
-            r("GKM_KONTO") = s(3) : r("K_OPISKONTA") = classKonta.cacheKonta.Rows.Find(s(3))("K_OPISKONTA") : r("K_TIPKONTA") = If(s(6) = "", CObj(DBNull.Value), s(6))
-            r("GKM_PARTNER") = s(4) : r("PARTNER") = s(5)
-            r("GKM_DOK") = "DOK-" & s(0) : r("GKM_DATDOK") = datum : r("GKM_OPIS") = "Nalog " & s(0)
-            r("GKM_DUGUJE") = CDec(s(7)) : r("GKM_POTRAZUJE") = CDec(s(8))
-            t.Rows.Add(r)
-            Dim poruka As String = String.Empty
-            Dim snimi As New classSnimiGKDnevni(True, Drow_DS(r, False))
-            snimi.SnimiStakvuSync(poruka)
-            Assert.Equal("", poruka)
-        Next
+        Knjizi({"10", "5", G, "1", "5", "2110", "P1", "Kupac Jedan", "50", "0"}, {"10", "5", G, "1", "5", "2400", "P3", "Ostali Tri", "70", "0"}, {"10", "5", G, "1", "5", "6110", "", "", "0", "120"},
+               {"10", "3", G, "3", "1", "2110", "P1", "Kupac Jedan", "300", "0"}, {"10", "3", G, "3", "1", "2110", "P2", "Kupac Dva", "200", "0"}, {"10", "3", G, "3", "1", "6110", "", "", "0", "500"},
+               {"10", "4", G, "3", "10", "5010", "", "", "150", "0"}, {"10", "4", G, "3", "10", "4320", "P1", "Kupac Jedan", "0", "150"})
+    End Sub
+
+    ''' <summary>The cash account 2040 and the cash orders (type 20): 20-1 on 10 January (2040 1000 / 6110), 20-2 on 5 March (2040 400 / 6110), 20-3 on 6 March (5010 250 / 2040).</summary>
+    Private Shared Sub NaloziBlagajne()
+        Konta({"2040", "Blagajna", "151"}, {"5010", "Troskovi materijala", ""}, {"6110", "Prihodi od prodaje", ""})
+        Knjizi({"20", "1", G, "1", "10", "2040", "", "", "1000", "0"}, {"20", "1", G, "1", "10", "6110", "", "", "0", "1000"},
+               {"20", "2", G, "3", "5", "2040", "", "", "400", "0"}, {"20", "2", G, "3", "5", "6110", "", "", "0", "400"},
+               {"20", "3", G, "3", "6", "5010", "", "", "250", "0"}, {"20", "3", G, "3", "6", "2040", "", "", "0", "250"})
     End Sub
 
     ''' <summary>Sets the inquiry's period: 1 February to 31 December (the January order is the opening balance).</summary>
@@ -201,6 +220,90 @@ Public Class JobsGKUpitTests
                     b.Dispose()
                 End Try
             Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BlagajnaPrintsTheCashBookOfTheCashAccountForThePeriod()
+        NaloziBlagajne()
+        classObrJed.QueueObrJed(1)
+        Using f As New MainForm
+            Dim b = Prikazi(Of GKUpitnaBlagajna)(f, f.GKBlagajnaPeriod)
+            Try
+                Assert.Equal(LR(151), b.Text)
+                ' Only the cash account (type 151) is offered.
+                Assert.Equal(1, b.GVKonta.RowCount)
+                Assert.Equal("2040", b.GVKonta.GetRowCellValue(0, b.colKonto))
+                b.GVKonta.FocusedRowHandle = 0
+                Period(b.deOdDatuma, b.deDodatuma)
+                PrintOtvaraPregled(b.btnPrintaj)
+                ' The report that Print shows, for the chosen account, period, cost centres and currency.
+                Using r As New GKBlagIzvjestajPeriod(CStr(b.GVKonta.GetFocusedRowCellValue(b.colKonto)), CDate(b.deOdDatuma.EditValue), CDate(b.deDodatuma.EditValue), False, CStr(b.cboObrJed.EditValue), b.cboObrJed.Text, CStr(b.LookUpValuta.EditValue))
+                    Dim stavke = r.Izvjestaji1.Tables("BlagIzvjestajDT")
+                    Assert.Equal({"20-2:400:0", "20-3:0:250"}, stavke.Rows.Cast(Of DataRow)().Select(Function(x) CStr(x("NALOG")) & ":" & CDec(x("PRIMITAK")).ToString("0") & ":" & CDec(x("IZDATAK")).ToString("0")))
+                    Assert.Equal("2040 - Blagajna", r.txtSubTitle.Text)
+                    Assert.Equal(FormatNumber(1000, 2), r.fldPrethodniSaldo.Text)
+                    Assert.Equal(FormatNumber(1150, 2), r.fldUkupnoSaldo.Text)
+                End Using
+            Finally
+                b.Close()
+                b.Dispose()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PrometNalogaGivesTheAccountsTurnoverOfTheChosenOrderTypesOnly()
+        NaloziSPartnerima()
+        NaloziBlagajne()
+        classVrsteNaloga.QueueVrsteNaloga(1)
+        For Each v In {({"10", "Izvodi"}), ({"20", "Blagajna"})}
+            If classVrsteNaloga.cacheVrsteNaloga.Select("VN = '" & v(0) & "'").Length > 0 Then Continue For
+            Dim r = classVrsteNaloga.cacheVrsteNaloga.NewRow()
+            r("VN") = v(0) : r("VN_NAZIV") = v(1) : r("VN_Aktivno") = 1
+            classVrsteNaloga.Snimi(True, r)
+        Next
+        Assert.True(SacekajDok(Function()
+                                   classVrsteNaloga.QueueVrsteNaloga(1)
+                                   Return classVrsteNaloga.cacheVrsteNaloga.Select("VN = '20'").Length > 0
+                               End Function))
+        Using f As New MainForm
+            Dim p = Prikazi(Of GKPrometNalogaUpitna)(f, f.GKPrometNaloga)
+            Try
+                Assert.Equal(LR(3085, -1), p.Text)
+                Assert.Equal({"10", "20"}, Enumerable.Range(0, p.GView.RowCount).Select(Function(i) CStr(p.GView.GetRowCellValue(i, p.colGKM_VN))))
+                ' The order type 20 checked in the grid's check-mark column, as a click on it does.
+                Dim izbor = CType(GetType(GKPrometNalogaUpitna).GetField("selektiranO", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(p), GridCheckMarkSelection)
+                izbor.SelectRow(1, True)
+                Period(p.deOdDatuma, p.deDodatuma)
+                PrintOtvaraPregled(p.btnPrintaj)
+            Finally
+                p.Close()
+                p.Dispose()
+            End Try
+        End Using
+        ' The report Print showed: GKBrutoBilans of the order types checked ('20'), the lines of type 10 left out.
+        Using r As New GKBrutoBilans(0, New Date(Godina, 2, 1), New Date(Godina, 12, 31), "'20'", False, False, False, "", 92, "", Nothing, False, False, False)
+            Assert.Equal({"2040:1000/0:400/250:1150", "5010:0/0:250/0:250", "6110:0/1000:0/400:-1400"}, Stanja(r.RmIzvjestaji1.Tables(0)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PocetnoStanjePrintsTheBalancesCarriedFromTheEarlierYears()
+        Konta({"2110", "Kupci u zemlji", "152"}, {"6110", "Prihodi od prodaje", ""})
+        Dim godina = CInt(gUserGodina)
+        Knjizi({"10", "9", CStr(godina - 1), "12", "15", "2110", "P1", "Kupac Jedan", "80", "0"}, {"10", "9", CStr(godina - 1), "12", "15", "6110", "", "", "0", "80"},
+               {"10", "1", CStr(godina), "2", "1", "2110", "P1", "Kupac Jedan", "30", "0"}, {"10", "1", CStr(godina), "2", "1", "6110", "", "", "0", "30"})
+        Using f As New MainForm
+            Dim prije = Application.OpenForms.Count
+            KlikniMeni(f, f.rpGK, f.GKIzvjestajPocetnoStanje)
+            Assert.Equal(prije + 1, Application.OpenForms.Count)
+            Application.OpenForms.Cast(Of Form)().Last().Close()
+        End Using
+        ' The report the item showed: the year's opening state, from the earlier year's lines only.
+        Using r As New GKNaloziReport(CStr(godina), -1)
+            Dim stanje = CType(r.DataSource, DataTable)
+            Assert.Equal({"2110:P1:80:0", "6110::0:80"}, stanje.Rows.Cast(Of DataRow)().Select(Function(x) x("KONTO") & ":" & x("PARTNER") & ":" & CDec(x("DUGUJE")).ToString("0") & ":" & CDec(x("POTRAZUJE")).ToString("0")))
         End Using
     End Sub
 
