@@ -164,4 +164,38 @@ Partial Public Class Store
         Return odgovor
     End Function
 
+    ''' <summary>
+    ''' The interest inquiry of one partner up to a day (Kamate_PopulateGRID): its invoices (table 0: debit lines of customer
+    ''' or other partner accounts, credit lines of supplier accounts, IsKupac 1, 2 or 0; due on the DPO, else the document's
+    ''' date) and its payments (table 1: the other side), each with its whole amount as the open SALDO.
+    ''' </summary>
+    Private Function Kamate(firma As String, partner As String, naDan As Date, isKupac As Integer) As DataSet
+        Dim racuni As New DataTable("Racuni"), uplate As New DataTable("Uplate")
+        racuni.Columns.Add("ID", GetType(Integer)) : racuni.Columns.Add("PARTNER")
+        For Each t In {racuni, uplate}
+            If t Is uplate Then t.Columns.Add("PARTNER")
+            t.Columns.Add("DOK") : t.Columns.Add("DATDOK", GetType(Date)) : t.Columns.Add("DPO", GetType(Date))
+        Next
+        racuni.Columns.Add("RAC", GetType(Decimal))
+        For Each t In {racuni, uplate}
+            t.Columns.Add("PLA", GetType(Decimal)) : t.Columns.Add("OPIS") : t.Columns.Add("SALDO", GetType(Decimal))
+        Next
+        For Each k In {"DANI", "KAMATA", "VRSTA", "DANITOTAL", "KAMATAPOSTO"}
+            racuni.Columns.Add(k, If(k = "VRSTA", GetType(Integer), GetType(Decimal)))
+        Next
+        racuni.Columns.Add("VRSTANAZIV")
+        Dim tip = If(isKupac = 0, "153", If(isKupac = 2, "154", "152"))
+        Dim tipovi As New Dictionary(Of String, String)
+        For Each r In Knjizenja(firma, tipovi).Where(Function(x) Convert.ToString(x("GKM_PARTNER")) = partner).OrderBy(Function(x) CDate(x("GKM_DATDOK")))
+            Dim konto = Convert.ToString(r("GKM_KONTO"))
+            If If(tipovi.ContainsKey(konto), tipovi(konto), Convert.ToString(r("K_TIPKONTA"))) <> tip OrElse CDate(r("GKM_DATDOK")).Date > naDan.Date Then Continue For
+            Dim rac = Iznos(r, If(isKupac = 0, "GKM_POTRAZUJE", "GKM_DUGUJE")), pla = Iznos(r, If(isKupac = 0, "GKM_DUGUJE", "GKM_POTRAZUJE"))
+            If rac <> 0D Then racuni.Rows.Add(r("GKM_ID"), partner, r("GKM_DOK"), r("GKM_DATDOK"), If(IsDBNull(r("GKM_DPO")), r("GKM_DATDOK"), r("GKM_DPO")), rac, 0D, r("GKM_OPIS"), rac, 0D, 0D, 0, 0D, 0D, "")
+            If pla <> 0D Then uplate.Rows.Add(partner, r("GKM_DOK"), r("GKM_DATDOK"), r("GKM_DATDOK"), pla, r("GKM_OPIS"), pla)
+        Next
+        Dim odgovor As New DataSet("DS")
+        odgovor.Tables.Add(racuni) : odgovor.Tables.Add(uplate)
+        Return odgovor
+    End Function
+
 End Class

@@ -307,4 +307,40 @@ Public Class JobsGKUpitTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub KamataComputesTheInterestOfEachKindOfPartnersInvoicesAndAsksForAPartner()
+        Konta({"2110", "Kupci u zemlji", "152"}, {"4320", "Dobavljaci u zemlji", "153"}, {"2040", "Blagajna", "151"}, {"5010", "Troskovi materijala", ""}, {"6110", "Prihodi od prodaje", ""})
+        Dim p = CStr(Godina - 1)
+        ' Last year: invoice to P1 on 15 January (1000), its payment of 400 on 14 February, and P1's own invoice as supplier on 1 March (500).
+        Knjizi({"10", "6", p, "1", "15", "2110", "P1", "Kupac Jedan", "1000", "0"}, {"10", "6", p, "1", "15", "6110", "", "", "0", "1000"},
+               {"10", "7", p, "2", "14", "2040", "", "", "400", "0"}, {"10", "7", p, "2", "14", "2110", "P1", "Kupac Jedan", "0", "400"},
+               {"10", "8", p, "3", "1", "5010", "", "", "500", "0"}, {"10", "8", p, "3", "1", "4320", "P1", "Kupac Jedan", "0", "500"})
+        Using f As New MainForm
+            ' item, myIsKupac, the partner kind of the title, P1's rows as "kind:amount:open"
+            For Each par In {Tuple.Create(CObj(f.gkKupciObracunKamata), 1S, 152, {"0:1000:600", "1:400:1000"}),
+                             Tuple.Create(CObj(f.gkDobavljaciObracunKamata), 0S, 153, {"0:500:500"}),
+                             Tuple.Create(CObj(f.gkOstaliObracunKamata), 2S, 154, New String() {})}
+                Dim k = Prikazi(Of GKKamataForm)(f, par.Item1)
+                Try
+                    Assert.Equal(par.Item2, k.myIsKupac)
+                    Assert.Equal(LR(2312) & " - " & LR(par.Item3), k.Text)
+                    If par.Item2 = 1S Then Assert.Equal(1, ZatvoriPoruke(Sub() Klik(k.btnOsvjezi)))
+                    k.txtPartner.Text = "P1"
+                    Klik(k.btnOsvjezi)
+                    Dim dt = CType(k.GControl.DataSource, DataTable)
+                    Assert.Equal(par.Item4, dt.Rows.Cast(Of DataRow)().Select(Function(x) x("VRSTA") & ":" & CDec(If(CInt(x("VRSTA")) = 0, x("RAC"), x("PLA"))).ToString("0") & ":" & CDec(x("SALDO")).ToString("0")))
+                    If par.Item2 = 1S Then
+                        ' The payment after 30 days of the invoice's 1000 due: 1000 x 30 x 12/365 %.
+                        Assert.Equal(9.86D, CDec(dt.Rows(1)("KAMATA")))
+                        Assert.True(CDec(dt.Rows(0)("KAMATA")) > 0D)
+                        PrintOtvaraPregled(k.btnPrintaj)
+                    End If
+                Finally
+                    k.Close()
+                    k.Dispose()
+                End Try
+            Next
+        End Using
+    End Sub
+
 End Class
