@@ -54,10 +54,7 @@ Partial Public Class Store
                                           (partneri.Count = 0 OrElse partneri.Contains(Convert.ToString(r("GKM_PARTNER")))) AndAlso
                                           (obrJed.Count = 0 OrElse obrJed.Contains(Convert.ToString(r("GKM_OBRJED")))) AndAlso
                                           CDate(r("GKM_DATNALOG")).Date <= doDat AndAlso (Not CBool(ulaz("SamoTekuciPeriod")) OrElse CDate(r("GKM_DATNALOG")).Date >= od)).ToList()
-        Dim t As New DataTable("BrzaKartica")
-        For Each k In {"ID", "RBR", "SIFRA", "GRUPA", "GRUPA2", "VN", "NALOG", "DATNALOG", "DOK", "DATDOK", "DPO", "OPIS", "OBRJED", "DUG", "POT", "SAL"}
-            t.Columns.Add(k, If({"ID", "RBR"}.Contains(k), GetType(Integer), If(k.StartsWith("DAT") OrElse k = "DPO", GetType(Date), If({"DUG", "POT", "SAL"}.Contains(k), GetType(Decimal), GetType(String)))))
-        Next
+        Dim t = NovaKartica()
         Dim kontoGrupa = Function(r As DataRow) Convert.ToString(r("GKM_KONTO")) & " - " & Convert.ToString(r("K_OPISKONTA"))
         Dim partnerGrupa = Function(r As DataRow) Convert.ToString(r("GKM_PARTNER")) & " - " & Convert.ToString(r("PARTNER"))
         Dim promet = op.Name = "KarticeIzvjestajBrziPrometByte"
@@ -65,20 +62,60 @@ Partial Public Class Store
             Dim sifra = Convert.ToString(r(If(vrste Is Nothing OrElse naziv = "KontaPartner", "GKM_KONTO", "GKM_PARTNER")))
             Dim grupa = If(vrste Is Nothing OrElse naziv = "KontaPartner", kontoGrupa(r), partnerGrupa(r))
             Dim grupa2 = If(vrste Is Nothing, "", If(naziv = "KontaPartner", partnerGrupa(r), kontoGrupa(r)))
-            Dim dug = Iznos(r, "GKM_DUGUJE"), pot = Iznos(r, "GKM_POTRAZUJE")
-            Dim pocetno = CDate(r("GKM_DATNALOG")).Date < od
-            Dim zbirni = If(promet OrElse pocetno, t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) CStr(x("GRUPA")) = grupa AndAlso CStr(x("GRUPA2")) = grupa2 AndAlso (promet OrElse CInt(x("ID")) = 0)), Nothing)
-            If zbirni IsNot Nothing Then
-                zbirni("DUG") = CDec(zbirni("DUG")) + dug : zbirni("POT") = CDec(zbirni("POT")) + pot : zbirni("SAL") = CDec(zbirni("DUG")) - CDec(zbirni("POT"))
-            ElseIf pocetno Then
-                t.Rows.Add(0, 0, sifra, grupa, grupa2, "", "", od, "", od, DBNull.Value, "Pocetno stanje", "", dug, pot, dug - pot)
-            Else
-                t.Rows.Add(r("GKM_ID"), 0, sifra, grupa, grupa2, r("GKM_VN"), r("GKM_NALOG"), r("GKM_DATNALOG"), r("GKM_DOK"), r("GKM_DATDOK"), r("GKM_DPO"), r("GKM_OPIS"), r("GKM_OBRJED"), dug, pot, dug - pot)
-            End If
+            Dodaj(t, r, sifra, grupa, grupa2, od, promet)
         Next
         Dim odgovor As New DataSet("Izvjestaji1")
         odgovor.Tables.Add(t)
         Return New Dictionary(Of String, Object) From {{"", Napravi(op.ReturnType, "Result", odgovor, VrstaOperacije.Citanje, Nothing)}}
+    End Function
+
+    Private Shared Function NovaKartica() As DataTable
+        Dim t As New DataTable("BrzaKartica")
+        For Each k In {"ID", "RBR", "SIFRA", "GRUPA", "GRUPA2", "VN", "NALOG", "DATNALOG", "DOK", "DATDOK", "DPO", "OPIS", "OBRJED", "DUG", "POT", "SAL"}
+            t.Columns.Add(k, If({"ID", "RBR"}.Contains(k), GetType(Integer), If(k.StartsWith("DAT") OrElse k = "DPO", GetType(Date), If({"DUG", "POT", "SAL"}.Contains(k), GetType(Decimal), GetType(String)))))
+        Next
+        Return t
+    End Function
+
+    ''' <summary>Adds a line to a card: before the period to its group's opening row (ID 0), for a turnover to its group's one row, else as itself.</summary>
+    Private Shared Sub Dodaj(t As DataTable, r As DataRow, sifra As String, grupa As String, grupa2 As String, od As Date, promet As Boolean)
+        Dim dug = Iznos(r, "GKM_DUGUJE"), pot = Iznos(r, "GKM_POTRAZUJE")
+        Dim pocetno = CDate(r("GKM_DATNALOG")).Date < od
+        Dim zbirni = If(promet OrElse pocetno, t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) CStr(x("GRUPA")) = grupa AndAlso CStr(x("GRUPA2")) = grupa2 AndAlso (promet OrElse CInt(x("ID")) = 0)), Nothing)
+        If zbirni IsNot Nothing Then
+            zbirni("DUG") = CDec(zbirni("DUG")) + dug : zbirni("POT") = CDec(zbirni("POT")) + pot : zbirni("SAL") = CDec(zbirni("DUG")) - CDec(zbirni("POT"))
+        ElseIf pocetno Then
+            t.Rows.Add(0, 0, sifra, grupa, grupa2, "", "", od, "", od, DBNull.Value, "Pocetno stanje", "", dug, pot, dug - pot)
+        Else
+            t.Rows.Add(r("GKM_ID"), 0, sifra, grupa, grupa2, r("GKM_VN"), r("GKM_NALOG"), r("GKM_DATNALOG"), r("GKM_DOK"), r("GKM_DATDOK"), r("GKM_DPO"), r("GKM_OPIS"), r("GKM_OBRJED"), dug, pot, dug - pot)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The card by cost centre (GKKarticeIzvjestajObrJed, table BrzaKartica): the lines booked to a cost centre, grouped
+    ''' by it, then by account ("ObrJed") or by partner of the accounts of the kind ("Kupci", "Dobavljaci", "Ostali");
+    ''' Niz1 narrows the accounts (and those under them) or the partners, Niz2 the cost centres; lines before the period
+    ''' are one opening row per group unless bSamoTekuci.
+    ''' </summary>
+    Private Function KarticaObrJed(firma As String, ulaz As Dictionary(Of String, Object)) As DataSet
+        Dim naziv = Convert.ToString(ulaz("NazivIzvjestaja"))
+        Dim od = CDate(ulaz("odDatuma")).Date, doDat = CDate(ulaz("doDatuma")).Date
+        Dim lista = Function(k As String) Convert.ToString(ulaz(k)).Split(","c, ";"c).Select(Function(s) s.Trim().Trim("'"c)).Where(Function(s) s <> "").ToList()
+        Dim niz1 = lista("Niz1"), obrJed = lista("Niz2")
+        Dim tip = If(naziv = "Kupci", "152", If(naziv = "Dobavljaci", "153", If(naziv = "Ostali", "154", Nothing)))
+        Dim tipovi As New Dictionary(Of String, String)
+        Dim t = NovaKartica()
+        For Each r In Knjizenja(firma, tipovi).OrderBy(Function(x) CDate(x("GKM_DATNALOG")))
+            Dim konto = Convert.ToString(r("GKM_KONTO")), partner = Convert.ToString(r("GKM_PARTNER")), oj = Convert.ToString(r("GKM_OBRJED"))
+            Dim datum = CDate(r("GKM_DATNALOG")).Date
+            If oj = "" OrElse (obrJed.Count > 0 AndAlso Not obrJed.Contains(oj)) OrElse datum > doDat OrElse (CBool(ulaz("bSamoTekuci")) AndAlso datum < od) Then Continue For
+            If tip IsNot Nothing AndAlso (If(tipovi.ContainsKey(konto), tipovi(konto), Convert.ToString(r("K_TIPKONTA"))) <> tip OrElse partner = "") Then Continue For
+            If niz1.Count > 0 AndAlso Not niz1.Any(Function(k) If(tip Is Nothing, konto.StartsWith(k), partner = k)) Then Continue For
+            Dodaj(t, r, If(tip Is Nothing, konto, partner), oj & " - " & Convert.ToString(r("ObrJedNaziv")), If(tip Is Nothing, konto & " - " & Convert.ToString(r("K_OPISKONTA")), partner & " - " & Convert.ToString(r("PARTNER"))), od, False)
+        Next
+        Dim odgovor As New DataSet("Izvjestaji1")
+        odgovor.Tables.Add(t)
+        Return odgovor
     End Function
 
     ''' <summary>

@@ -135,6 +135,7 @@ Public Class Store
                     Dim odgovor = Bilans(firma, CDate(ulaz("OdDat")), CDate(ulaz("DoDat")), If(op.Name = "BilansKupacaReport", Convert.ToString(ulaz("TipPartnera")), Nothing), sirina, If(op.Name = "GKPrometNaloga", Convert.ToString(ulaz("NizVN")), ""))
                     Return New Dictionary(Of String, Object) From {{"", odgovor}, {"Sirina", sirina}, {"sMessage", ""}}
                 Case "Report_BlagajnickiIzvjestajPeriod" : Return New Dictionary(Of String, Object) From {{"", Blagajna(firma, Convert.ToString(ulaz("Konto")), CDate(ulaz("OdDat")), CDate(ulaz("DoDat")), Convert.ToString(ulaz("ObrJedID")))}}
+                Case "GKKarticeIzvjestajObrJed" : Return New Dictionary(Of String, Object) From {{"", KarticaObrJed(firma, ulaz)}, {"sMessage", ""}}
                 Case "Kamate_PopulateGRID" : Return New Dictionary(Of String, Object) From {{"", Kamate(firma, Convert.ToString(ulaz("Partner")), CDate(ulaz("NaDan")), CInt(ulaz("IsKupac")))}, {"sMessage", ""}}
                 Case "GK_SS_PocStanje_Byte" : If CInt(ulaz("iVrsta")) = 1 Then Return New Dictionary(Of String, Object) From {{"", Zip.Spakuj(PocetnoStanje(firma, CInt(Val(ulaz("xGodina")))))}, {"sMessage", ""}}
             End Select

@@ -71,7 +71,7 @@ Public Class JobsGKUpitTests
                                End Function))
     End Sub
 
-    ''' <summary>Ledger lines (VN, order, year, month, day, account, partner, partner's name, debit, credit) posted through the journal's own synchronous save.</summary>
+    ''' <summary>Ledger lines (VN, order, year, month, day, account, partner, partner's name, debit, credit[, cost centre, its name]) posted through the journal's own synchronous save.</summary>
     Private Shared Sub Knjizi(ParamArray stavke As String()())
         classGKDnevni.cachoGKMaster_CreateStructure()
         Dim t = classGKDnevni.cachoGKMaster.Clone()
@@ -85,6 +85,7 @@ Public Class JobsGKUpitTests
             r("GKM_PARTNER") = s(6) : r("PARTNER") = s(7)
             r("GKM_DOK") = "DOK-" & s(1) : r("GKM_DATDOK") = datum : r("GKM_OPIS") = "Nalog " & s(0) & "-" & s(1)
             r("GKM_DUGUJE") = CDec(s(8)) : r("GKM_POTRAZUJE") = CDec(s(9))
+            If s.Length > 10 Then r("GKM_OBRJED") = s(10) : r("ObrJedNaziv") = s(11)
             t.Rows.Add(r)
             Dim poruka As String = String.Empty
             Dim snimi As New classSnimiGKDnevni(True, Drow_DS(r, False))
@@ -338,6 +339,46 @@ Public Class JobsGKUpitTests
                 Finally
                     k.Close()
                     k.Dispose()
+                End Try
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ObracunskeJediniceShowTheCardOfEachCostCentreByAccountOrByKindOfPartner()
+        Konta({"2110", "Kupci u zemlji", "152"}, {"4320", "Dobavljaci u zemlji", "153"}, {"5010", "Troskovi materijala", ""}, {"6110", "Prihodi od prodaje", ""})
+        ' Orders booked to the cost centres 1 (Prodavnica) and 2 (Servis).
+        Knjizi({"10", "11", G, "3", "2", "2110", "P1", "Kupac Jedan", "300", "0", "1", "Prodavnica"}, {"10", "11", G, "3", "2", "6110", "", "", "0", "300", "1", "Prodavnica"},
+               {"10", "12", G, "3", "3", "2110", "P2", "Kupac Dva", "200", "0", "2", "Servis"}, {"10", "12", G, "3", "3", "6110", "", "", "0", "200", "2", "Servis"},
+               {"10", "13", G, "3", "4", "5010", "", "", "80", "0", "1", "Prodavnica"}, {"10", "13", G, "3", "4", "4320", "P1", "Kupac Jedan", "0", "80", "1", "Prodavnica"})
+        Using f As New MainForm
+            ' item, myPosiljalac, the list the screen asks for, rows as "cost centre:account or partner:saldo"
+            For Each par In {Tuple.Create(CObj(f.GKObracunskeIzvjestaj), "0", "Konta", {"1:2110:300", "1:4320:-80", "1:5010:80", "1:6110:-300", "2:2110:200", "2:6110:-200"}),
+                             Tuple.Create(CObj(f.gkKupciObracunske), "1", "Partneri", {"1:P1:300", "2:P2:200"}),
+                             Tuple.Create(CObj(f.gkDobavljaciObracunske), "2", "Partneri", {"1:P1:-80"}),
+                             Tuple.Create(CObj(f.gkOstaliObracunske), "3", "Partneri", New String() {})}
+                Dim o = Prikazi(Of GKUpitnaObrJed)(f, par.Item1)
+                Try
+                    Assert.Equal(par.Item2, o.myPosiljalac)
+                    Assert.Equal(par.Item3, o.lblKonta.Text)
+                    Period(o.deOdDatum, o.deDoDatum)
+                    Using r = Izvjestaj(AddressOf o.NapraviIzvjestaj)
+                        Dim kartica = CType(r.DataSource, DataTable)
+                        Assert.Equal(par.Item4, kartica.Rows.Cast(Of DataRow)().Select(Function(x) CStr(x("GRUPA")).Substring(0, 1) & ":" & CStr(x("SIFRA")) & ":" & CDec(x("SAL")).ToString("0", Globalization.CultureInfo.InvariantCulture)).OrderBy(Function(x) x))
+                    End Using
+                    If par.Item2 = "0" Then
+                        ' One cost centre asked for, then an emptied period (this year, the screen's default) printed.
+                        o.txtObrJed.Text = "2"
+                        Using r = Izvjestaj(AddressOf o.NapraviIzvjestaj)
+                            Assert.Equal(2, CType(r.DataSource, DataTable).Rows.Count)
+                        End Using
+                        o.deOdDatum.EditValue = Nothing
+                        PrintOtvaraPregled(o.btnPrintaj)
+                        Assert.Equal(New Date(Godina, 1, 1), CDate(o.deOdDatum.EditValue))
+                    End If
+                Finally
+                    o.Close()
+                    o.Dispose()
                 End Try
             Next
         End Using
