@@ -25,7 +25,8 @@ Partial Public Class Store
     ''' <summary>
     ''' A card (table BrzaKartica) for the period: "KarticeKonta" by account; "SaldoKontiKupaca", "SaldoKontiDobavljaca",
     ''' "SaldoKontiOstali" by partner of the accounts of that type, "KupDob" by partner who is both customer and supplier
-    ''' (each with its accounts as the second group); KontaPartneriIzvjestajByte by account, then partner. The lists of
+    ''' (each with its accounts as the second group); KontaPartneriIzvjestajByte by account, then partner (Obrnuto: the
+    ''' other way round). The lists of
     ''' accounts (nizKontaPLU, an account and those under it), partners and cost centres (comma-separated) narrow it;
     ''' lines before the period are one opening row per group unless SamoTekuciPeriod; the Promet operation gives one
     ''' row per group.
@@ -62,6 +63,8 @@ Partial Public Class Store
             Dim sifra = Convert.ToString(r(If(vrste Is Nothing OrElse naziv = "KontaPartner", "GKM_KONTO", "GKM_PARTNER")))
             Dim grupa = If(vrste Is Nothing OrElse naziv = "KontaPartner", kontoGrupa(r), partnerGrupa(r))
             Dim grupa2 = If(vrste Is Nothing, "", If(naziv = "KontaPartner", partnerGrupa(r), kontoGrupa(r)))
+            ' The partner-account table's Obrnuto (sent as IsPromet): by partner, then account.
+            If naziv = "KontaPartner" AndAlso CBool(ulaz("IsPromet")) Then sifra = Convert.ToString(r("GKM_PARTNER")) : grupa = partnerGrupa(r) : grupa2 = kontoGrupa(r)
             Dodaj(t, r, sifra, grupa, grupa2, od, promet)
         Next
         Dim odgovor As New DataSet("Izvjestaji1")

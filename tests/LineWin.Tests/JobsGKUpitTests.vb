@@ -384,4 +384,26 @@ Public Class JobsGKUpitTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub PartnerKontoTableGivesThePartnersAccountsAndTheOtherWayRound()
+        NaloziSPartnerima()
+        Using f As New MainForm
+            Dim p = Prikazi(Of GKUpitnaPartnerKonto)(f, f.GKPartnerKonto2)
+            Try
+                Period(p.deOdDatum, p.deDoDatum)
+                p.txtPartneri.Text = "P1"
+                Dim redovi = Function() CType(p.GCPregled.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(x) CStr(x("GRUPA")).Split(" "c)(0) & ":" & CStr(x("GRUPA2")).Split(" "c)(0) & ":" & CDec(x("SAL")).ToString("0", Globalization.CultureInfo.InvariantCulture)).OrderBy(Function(x) x)
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(p.btnUcitaj)))
+                ' P1's accounts: the customer account (opening 50, then 300) and the supplier account.
+                Assert.Equal({"2110:P1:300", "2110:P1:50", "4320:P1:-150"}, redovi())
+                p.chkObrnuto.Checked = True
+                Klik(p.btnUcitaj)
+                Assert.Equal({"P1:2110:300", "P1:2110:50", "P1:4320:-150"}, redovi())
+            Finally
+                p.Close()
+                p.Dispose()
+            End Try
+        End Using
+    End Sub
+
 End Class
