@@ -34,9 +34,8 @@ Public Class JobsGKUpitTests
         Application.OpenForms.Cast(Of Form)().Last().Close()
     End Sub
 
-    ''' <summary>Builds the screen's report; a message box it shows (a service error) is closed and fails the test with its text.</summary>
-    Private Shared Function Izvjestaj(ByVal napravi As Func(Of DevExpress.XtraReports.UI.XtraReport)) As DevExpress.XtraReports.UI.XtraReport
-        Dim r As DevExpress.XtraReports.UI.XtraReport = Nothing
+    ''' <summary>Runs the call and closes each message box it opens (the newest first); gives their texts.</summary>
+    Private Shared Function PorukeOd(ByVal poziv As Action) As List(Of String)
         Dim tekstovi As New List(Of String)
         Dim zatvoreni As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
         Using t As New Timer With {.Interval = 100}
@@ -48,9 +47,16 @@ Public Class JobsGKUpitTests
                                    f.Close()
                                End Sub
             t.Start()
-            r = napravi()
+            poziv()
             t.Stop()
         End Using
+        Return tekstovi
+    End Function
+
+    ''' <summary>Builds the screen's report; a message box it shows (a service error) is closed and fails the test with its text.</summary>
+    Private Shared Function Izvjestaj(ByVal napravi As Func(Of DevExpress.XtraReports.UI.XtraReport)) As DevExpress.XtraReports.UI.XtraReport
+        Dim r As DevExpress.XtraReports.UI.XtraReport = Nothing
+        Dim tekstovi = PorukeOd(Sub() r = napravi())
         Assert.True(tekstovi.Count = 0, String.Join(Environment.NewLine, tekstovi))
         Return r
     End Function
@@ -403,6 +409,36 @@ Public Class JobsGKUpitTests
                 p.Close()
                 p.Dispose()
             End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub KufKifOpenTheirBooksForTheYearAndRefuseAnEditWithoutTheRight()
+        Konta({"2110", "Kupci u zemlji", "152"}, {"6110", "Prihodi od prodaje", ""})
+        classVrsteNaloga.QueueVrsteNaloga(1)
+        Using f As New MainForm
+            For Each par In {Tuple.Create(CObj(f.gkKUF), "KUF"), Tuple.Create(CObj(f.gkKIF), "KIF")}
+                Dim k As GKKUFKIFForm = Nothing
+                Dim poruke = PorukeOd(Sub() k = Prikazi(Of GKKUFKIFForm)(f, par.Item1))
+                Try
+                    Assert.True(poruke.Count = 0, String.Join(Environment.NewLine, poruke))
+                    Assert.Equal(par.Item2, k.MyPosiljalac)
+                    Assert.Equal(par.Item2, k.Text)
+                    ' The book lists the VAT lines that invoices post; the ledger's own entry posts none.
+                    Assert.Equal(0, k.GView.RowCount)
+                    Dim prava = GetUser.UserRights(gFirmaGUID)
+                    Dim gk = prava.GK
+                    prava.GK = 0
+                    Try
+                        Assert.Equal(1, ZatvoriPoruke(Sub() Klik(k.btnIzmjeni)))
+                    Finally
+                        prava.GK = gk
+                    End Try
+                Finally
+                    k.Close()
+                    k.Dispose()
+                End Try
+            Next
         End Using
     End Sub
 
