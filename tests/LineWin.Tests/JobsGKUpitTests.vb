@@ -434,6 +434,19 @@ Public Class JobsGKUpitTests
                     Finally
                         prava.GK = gk
                     End Try
+                    ' KUF's Print asks for the book and period on its panel, then opens the preview. The report reads the
+                    ' language that the main window's language menu sets (its default), which the test's hidden main
+                    ' window never builds.
+                    If par.Item2 = "KUF" Then
+                        Dim jezik = gLanguage
+                        gLanguage = "Bosanski"
+                        Try
+                            Klik(k.btnPrintaj)
+                            PrintOtvaraPregled(k.btnPrintPrint)
+                        Finally
+                            gLanguage = jezik
+                        End Try
+                    End If
                 Finally
                     k.Close()
                     k.Dispose()
