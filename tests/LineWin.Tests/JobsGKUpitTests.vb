@@ -455,4 +455,30 @@ Public Class JobsGKUpitTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub KarticeRazneGiveTheCardOfTheChosenAccountAndPartnerWithOrWithoutTheOpeningBalance()
+        NaloziSPartnerima()
+        Using f As New MainForm
+            Dim k = Prikazi(Of GKKarticeRazneForm)(f, f.GKKarticerazne)
+            Try
+                Period(k.deOdDatum, k.deDoDatum)
+                k.txtKonta.Text = "2110"
+                k.txtPartneri.Text = "P1"
+                Dim redovi = Function() As IEnumerable(Of String)
+                                 Using r = Izvjestaj(AddressOf k.NapraviIzvjestaj)
+                                     Return CType(r.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(x) CStr(x("OPIS")) & ":" & CDec(x("SAL")).ToString("0", Globalization.CultureInfo.InvariantCulture)).ToList()
+                                 End Using
+                             End Function
+                ' P1's lines of 2110: the January order as the opening balance, then the March one (P2's line left out).
+                Assert.Equal({"Pocetno stanje:50", "Nalog 10-3:300"}, redovi())
+                k.chkSamoTekuci.Checked = True
+                Assert.Equal({"Nalog 10-3:300"}, redovi())
+                PrintOtvaraPregled(k.btnPrintaj)
+            Finally
+                k.Close()
+                k.Dispose()
+            End Try
+        End Using
+    End Sub
+
 End Class
