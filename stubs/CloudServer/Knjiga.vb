@@ -191,13 +191,15 @@ Partial Public Class Store
         Return odgovor
     End Function
 
-    ''' <summary>The opening state of a year (GK_SS_PocStanje_Byte): each account's and partner's balance of the earlier years' lines.</summary>
-    Private Function PocetnoStanje(firma As String, godina As Integer) As DataSet
+    ''' <summary>The opening state of a year (GK_SS_PocStanje_Byte): each account's and partner's balance of the earlier years' lines (and cost centre's: GK_SS_PocStanje_Byte_ObrJed).</summary>
+    Private Function PocetnoStanje(firma As String, godina As Integer, poObrJed As Boolean) As DataSet
         Dim t As New DataTable("PocetnoStanje")
+        If poObrJed Then t.Columns.Add("OBRJED")
         t.Columns.Add("KONTO") : t.Columns.Add("NAZIV") : t.Columns.Add("PARTNER") : t.Columns.Add("DUGUJE", GetType(Decimal)) : t.Columns.Add("POTRAZUJE", GetType(Decimal))
-        For Each g In Knjizenja(firma, New Dictionary(Of String, String)).Where(Function(x) CDate(x("GKM_DATNALOG")).Year < godina).GroupBy(Function(x) Convert.ToString(x("GKM_KONTO")) & "|" & Convert.ToString(x("GKM_PARTNER"))).OrderBy(Function(x) x.Key)
+        For Each g In Knjizenja(firma, New Dictionary(Of String, String)).Where(Function(x) CDate(x("GKM_DATNALOG")).Year < godina).GroupBy(Function(x) If(poObrJed, Convert.ToString(x("GKM_OBRJED")) & "|", "") & Convert.ToString(x("GKM_KONTO")) & "|" & Convert.ToString(x("GKM_PARTNER"))).OrderBy(Function(x) x.Key)
             Dim saldo = g.Sum(Function(x) Iznos(x, "GKM_DUGUJE") - Iznos(x, "GKM_POTRAZUJE"))
-            If saldo <> 0D Then t.Rows.Add(g.First()("GKM_KONTO"), g.First()("K_OPISKONTA"), g.First()("GKM_PARTNER"), Math.Max(saldo, 0D), Math.Max(-saldo, 0D))
+            Dim red = New Object() {g.First()("GKM_KONTO"), g.First()("K_OPISKONTA"), g.First()("GKM_PARTNER"), Math.Max(saldo, 0D), Math.Max(-saldo, 0D)}
+            If saldo <> 0D Then t.Rows.Add(If(poObrJed, {g.First()("GKM_OBRJED")}.Concat(red).ToArray(), red))
         Next
         Dim odgovor As New DataSet("Nalozi")
         odgovor.Tables.Add(t)

@@ -137,7 +137,7 @@ Public Class Store
                 Case "Report_BlagajnickiIzvjestajPeriod" : Return New Dictionary(Of String, Object) From {{"", Blagajna(firma, Convert.ToString(ulaz("Konto")), CDate(ulaz("OdDat")), CDate(ulaz("DoDat")), Convert.ToString(ulaz("ObrJedID")))}}
                 Case "GKKarticeIzvjestajObrJed" : Return New Dictionary(Of String, Object) From {{"", KarticaObrJed(firma, ulaz)}, {"sMessage", ""}}
                 Case "Kamate_PopulateGRID" : Return New Dictionary(Of String, Object) From {{"", Kamate(firma, Convert.ToString(ulaz("Partner")), CDate(ulaz("NaDan")), CInt(ulaz("IsKupac")))}, {"sMessage", ""}}
-                Case "GK_SS_PocStanje_Byte" : If CInt(ulaz("iVrsta")) = 1 Then Return New Dictionary(Of String, Object) From {{"", Zip.Spakuj(PocetnoStanje(firma, CInt(Val(ulaz("xGodina")))))}, {"sMessage", ""}}
+                Case "GK_SS_PocStanje_Byte", "GK_SS_PocStanje_Byte_ObrJed" : If CInt(ulaz("iVrsta")) = 1 Then Return New Dictionary(Of String, Object) From {{"", Zip.Spakuj(PocetnoStanje(firma, CInt(Val(ulaz("xGodina"))), op.Name.EndsWith("ObrJed")))}, {"sMessage", ""}}
             End Select
         End If
         ' The values sent (not the ByRef ones, which come back): scalars filter a read or a delete, and a save of scalars alone keeps them.

@@ -296,22 +296,29 @@ Public Class JobsGKUpitTests
     End Sub
 
     <Fact>
-    Public Sub PocetnoStanjePrintsTheBalancesCarriedFromTheEarlierYears()
+    Public Sub PocetnoStanjePrintsTheBalancesCarriedFromTheEarlierYearsInAllAndByCostCentre()
         Konta({"2110", "Kupci u zemlji", "152"}, {"6110", "Prihodi od prodaje", ""})
         Dim godina = CInt(gUserGodina)
-        Knjizi({"10", "9", CStr(godina - 1), "12", "15", "2110", "P1", "Kupac Jedan", "80", "0"}, {"10", "9", CStr(godina - 1), "12", "15", "6110", "", "", "0", "80"},
+        ' Last year: 2110 P1 80 / 6110 80 (cost centre 1) and 2110 P1 20 / 6110 20 (cost centre 2); this year: 2110 P1 30 / 6110.
+        Knjizi({"10", "9", CStr(godina - 1), "12", "15", "2110", "P1", "Kupac Jedan", "80", "0", "1", "Prodavnica"}, {"10", "9", CStr(godina - 1), "12", "15", "6110", "", "", "0", "80", "1", "Prodavnica"},
+               {"10", "10", CStr(godina - 1), "12", "20", "2110", "P1", "Kupac Jedan", "20", "0", "2", "Servis"}, {"10", "10", CStr(godina - 1), "12", "20", "6110", "", "", "0", "20", "2", "Servis"},
                {"10", "1", CStr(godina), "2", "1", "2110", "P1", "Kupac Jedan", "30", "0"}, {"10", "1", CStr(godina), "2", "1", "6110", "", "", "0", "30"})
         Using f As New MainForm
-            Dim prije = Application.OpenForms.Count
-            KlikniMeni(f, f.rpGK, f.GKIzvjestajPocetnoStanje)
-            Assert.Equal(prije + 1, Application.OpenForms.Count)
-            Application.OpenForms.Cast(Of Form)().Last().Close()
+            For Each stavka In {f.GKIzvjestajPocetnoStanje, f.GKIzvjestajPocetnoStanjeObrJed}
+                Dim prije = Application.OpenForms.Count
+                KlikniMeni(f, f.rpGK, stavka)
+                Assert.Equal(prije + 1, Application.OpenForms.Count)
+                Application.OpenForms.Cast(Of Form)().Last().Close()
+            Next
         End Using
-        ' The report the item showed: the year's opening state, from the earlier year's lines only.
-        Using r As New GKNaloziReport(CStr(godina), -1)
-            Dim stanje = CType(r.DataSource, DataTable)
-            Assert.Equal({"2110:P1:80:0", "6110::0:80"}, stanje.Rows.Cast(Of DataRow)().Select(Function(x) x("KONTO") & ":" & x("PARTNER") & ":" & CDec(x("DUGUJE")).ToString("0") & ":" & CDec(x("POTRAZUJE")).ToString("0")))
-        End Using
+        ' The reports the items showed: the year's opening state from the earlier year's lines only, in all and by cost centre.
+        Dim stanje = Function(vrsta As Integer, kolone As String())
+                         Using r As New GKNaloziReport(CStr(godina), vrsta)
+                             Return CType(r.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(x) String.Join(":", kolone.Select(Function(k) If(TypeOf x(k) Is Decimal, CDec(x(k)).ToString("0"), CStr(x(k)))))).ToList()
+                         End Using
+                     End Function
+        Assert.Equal({"2110:P1:100:0", "6110::0:100"}, stanje(-1, {"KONTO", "PARTNER", "DUGUJE", "POTRAZUJE"}))
+        Assert.Equal({"1:2110:P1:80:0", "1:6110::0:80", "2:2110:P1:20:0", "2:6110::0:20"}, stanje(-2, {"OBRJED", "KONTO", "PARTNER", "DUGUJE", "POTRAZUJE"}))
     End Sub
 
     <Fact>
