@@ -132,6 +132,16 @@ Public Class Store
                 Case "BrisiNalog" : Return BrisiNalog(firma, Convert.ToString(ulaz("VN")), Convert.ToString(ulaz("Nalog")), CInt(ulaz("Godina")))
                 Case "GK_SS_NaloziReport_Byte" : Return StavkeNaloga(firma, Convert.ToString(ulaz("xNalozi")))
                 Case "GKPrometSvega" : Return Promet(firma, CInt(ulaz("iVrsta")))
+                ' The cards and the trial balances (Knjiga.vb).
+                Case "KarticeIzvjestajBrziByte", "KarticeIzvjestajBrziByteExt", "KarticeIzvjestajBrziPrometByte", "KontaPartneriIzvjestajByte" : Return Kartice(firma, op, ulaz)
+                Case "BrutoBilansReport", "BilansKupacaReport", "GKPrometNaloga"
+                    Dim sirina = 0
+                    Dim odgovor = Bilans(firma, CDate(ulaz("OdDat")), CDate(ulaz("DoDat")), If(op.Name = "BilansKupacaReport", Convert.ToString(ulaz("TipPartnera")), Nothing), sirina, If(op.Name = "GKPrometNaloga", Convert.ToString(ulaz("NizVN")), ""))
+                    Return New Dictionary(Of String, Object) From {{"", odgovor}, {"Sirina", sirina}, {"sMessage", ""}}
+                Case "Report_BlagajnickiIzvjestajPeriod" : Return New Dictionary(Of String, Object) From {{"", Blagajna(firma, Convert.ToString(ulaz("Konto")), CDate(ulaz("OdDat")), CDate(ulaz("DoDat")), Convert.ToString(ulaz("ObrJedID")))}}
+                Case "GKKarticeIzvjestajObrJed" : Return New Dictionary(Of String, Object) From {{"", KarticaObrJed(firma, ulaz)}, {"sMessage", ""}}
+                Case "Kamate_PopulateGRID" : Return New Dictionary(Of String, Object) From {{"", Kamate(firma, Convert.ToString(ulaz("Partner")), CDate(ulaz("NaDan")), CInt(ulaz("IsKupac")))}, {"sMessage", ""}}
+                Case "GK_SS_PocStanje_Byte", "GK_SS_PocStanje_Byte_ObrJed" : If CInt(ulaz("iVrsta")) = 1 Then Return New Dictionary(Of String, Object) From {{"", Zip.Spakuj(PocetnoStanje(firma, CInt(Val(ulaz("xGodina"))), op.Name.EndsWith("ObrJed")))}, {"sMessage", ""}}
             End Select
         End If
         ' A till's receipt (CloudRMPOS SaveZag): the server makes the header's id, which the receipt's lines and payments
