@@ -6,6 +6,8 @@ Partial Public Class MainForm
     ''' </summary>
     Private Sub MainForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         MeLoading = True
+        ' The language the menu saved for the next start (Jeziki_ItemClick); Bosanski as that menu's default.
+        gLanguage = If(Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\" & gRegistryName, "Language", Nothing), "Bosanski")
         PostaviJezikeUMeniju()
         Resursi()
         PrijavaUFirmu()

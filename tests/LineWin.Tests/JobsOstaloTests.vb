@@ -81,6 +81,35 @@ Public Class JobsOstaloTests
         Return Enumerable.Range(0, g.RowCount).Select(Function(i) Convert.ToString(g.GetRowCellValue(i, kol))).ToList()
     End Function
 
+    ''' <summary>
+    ''' The language submenu of the application menu (built by the main window's Load): the start takes the language saved
+    ''' for it (Bosanski when none is), a click on another language switches it and saves it in the program's registry key
+    ''' (the installer's key, made here), and the next start begins in it.
+    ''' </summary>
+    <Fact>
+    Public Sub LanguageMenuSwitchesTheLanguageForThisAndTheNextStart()
+        Using k = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(gRegistryName)
+            k.DeleteValue("Language", False)
+        End Using
+        Try
+            Using f = Glavna()
+                Assert.Equal("Bosanski", gLanguage)
+                Assert.True(CType(f.RibonAplikacije.Items.Item("BosanskiJezik"), DevExpress.XtraBars.BarCheckItem).Checked)
+                KlikniMeni(f, Nothing, f.RibonAplikacije.Items.Item("HrvatskiJezik"))
+                Assert.Equal("Hrvatski", gLanguage)
+            End Using
+            gLanguage = Nothing
+            Using f = Glavna()
+                Assert.Equal("Hrvatski", gLanguage)
+                Assert.True(CType(f.RibonAplikacije.Items.Item("HrvatskiJezik"), DevExpress.XtraBars.BarCheckItem).Checked)
+            End Using
+        Finally
+            Using k = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(gRegistryName)
+                k.DeleteValue("Language", False)
+            End Using
+        End Try
+    End Sub
+
     <Fact>
     Public Sub SVKaroserijaSavesTwoBodyShapesRenamesOneAndKeepsTheEditOpenForAnEmptyName()
         Using f = Glavna()
