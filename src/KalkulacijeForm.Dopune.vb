@@ -36,10 +36,19 @@ Partial Public Class KalkulacijeForm
     ''' ExcellCallBack_Simple takes it. Unknown numbers are listed and nothing is imported.
     ''' </summary>
     Private Sub ExcellCallBack_SimpleKataloski(DT As DataTable, DummyNacin As String)
+        ExcellCallBack_SimplePoKoloni(DT, DummyNacin, classArtikal.cacheArtikli, "ART_KATBR", "Ne postoje kataloški brojevi u artiklima:")
+    End Sub
+
+    ''' <summary>The simple Excel import with bar codes in column A, turned into their articles' codes (cacheArtikalBarkodovi) as catalogue numbers are.</summary>
+    Private Sub ExcellCallBack_SimpleBarKod(DT As DataTable, DummyNacin As String)
+        ExcellCallBack_SimplePoKoloni(DT, DummyNacin, classArtikal.cacheArtikalBarkodovi, "ART_BARKOD", "Ne postoje barkodovi u artiklima:")
+    End Sub
+
+    Private Sub ExcellCallBack_SimplePoKoloni(DT As DataTable, DummyNacin As String, Izvor As DataTable, Kolona As String, Poruka As String)
         If DT IsNot Nothing AndAlso DT.Columns.Count > 2 Then
             Dim nepostojeci As String = ""
             For Each r As DataRow In DT.Rows
-                Dim nadjeni As DataRow() = classArtikal.cacheArtikli.Select("ART_KATBR='" & NullToPrazno(r(0)).Replace("'", "''") & "'")
+                Dim nadjeni As DataRow() = Izvor.Select(Kolona & "='" & NullToPrazno(r(0)).Replace("'", "''") & "'")
                 If nadjeni.Length = 0 Then
                     nepostojeci &= NullToPrazno(r(0)) & vbCrLf
                 Else
@@ -47,7 +56,7 @@ Partial Public Class KalkulacijeForm
                 End If
             Next
             If nepostojeci <> "" Then
-                MyNotePad("Ne postoje kataloški brojevi u artiklima:" & vbCrLf & nepostojeci)
+                MyNotePad(Poruka & vbCrLf & nepostojeci)
                 Exit Sub
             End If
         End If
@@ -90,6 +99,24 @@ Partial Public Class KalkulacijeForm
     End Sub
 
 #Region "Handlers"
+    ''' <summary>The Excel import with bar codes in column A (the third simple import of the menu).</summary>
+    Private Sub btnImportExcelBarKod_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnImportExcelBarKod.ItemClick
+        If gOnlineOffLine <> 1 Then OpcijaNijeDostupnaUOffLine() : Exit Sub
+        If GVZag.FocusedRowHandle = Int32.MinValue Or GVZag.FocusedRowHandle = Int32.MinValue + 2 Then Exit Sub
+        Using frmImport As New RMUpitnaImportExcel With {.mySkladiste = _Konto, .myVS = VrstaSkladista, .myZagID = GVZag.GetFocusedRowCellValue(colRMZ_ID),
+                                                          .CallBackExcel = AddressOf ExcellCallBack_SimpleBarKod,
+                                                          .myKonvencija = "Kolone: A-Barkod, B-Količina, C-Cijena (NC/FC)   (Opcija: D-MPC, E-POPUST,F-CARTARIFA)"}
+            frmImport.ShowDialog(Me)
+        End Using
+    End Sub
+
+    ''' <summary>The "..." beside the expiry date: with FEFO 3, an article with a shelf life takes its expiry from the FEFO dialog, as its code's Validating gives it.</summary>
+    Private Sub btnPreracunRokovaA_Click(sender As Object, e As EventArgs) Handles btnPreracunRokovaA.Click
+        If GetFirma().PracenjeFEFO <> 3 OrElse txtSifraA.Text.Length <> 5 Then Exit Sub
+        Dim row As DataRow = classArtikal.cacheArtikli.Rows.Find(txtSifraA.Text)
+        If row IsNot Nothing AndAlso row("ART_DANITRAJANJA") > 0 Then Sifra_Validating_Fefo3()
+    End Sub
+
     ''' <summary>The header list as it is shown, previewed through PrintableComponentLink1.</summary>
     Private Sub btnPopis_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPopis.ItemClick
         PrintableComponentLink1.CreateDocument()
