@@ -12,7 +12,7 @@ Public Enum VrstaOperacije
     Brisanje
 End Enum
 
-Public Class Store
+Partial Public Class Store
 
     Private Shared ReadOnly Brisanja As String() = {"Obrisi", "Brisi", "Delete", "Remove", "Izbrisi"}
     Private Shared ReadOnly Snimanja As String() = {"Snimi", "Save", "Insert", "Update", "Izmjeni", "Dodaj", "Add", "Set", "Upisi", "Kreiraj", "Create", "Spremi", "Razmjena"}
@@ -115,6 +115,9 @@ Public Class Store
         If firma Is Nothing Then firma = ""
         ' A read of a family's zipped bytes (Materijal_PopulateGrid_Byte) reads the family (Materijal), unless the bytes' own family is kept.
         If porodica.EndsWith("_Byte", StringComparison.OrdinalIgnoreCase) AndAlso Kept(firma, porodica, False) Is Nothing Then porodica = porodica.Substring(0, porodica.Length - 5)
+        ' The goods documents' headers and lines (Roba.vb).
+        Dim roba = Robno(op, firma, ulaz)
+        If roba IsNot Nothing Then Return roba
         ' The ledger's lines (CloudGK): SnimiStavku keeps them and PopulateGrid reads the same family.
         If op.Contract = "ICloudGK" AndAlso {"SnimiStavku", "PopulateGrid"}.Contains(op.Name) Then porodica = "GKStavke"
         ' The answers below come from the kept lines; while none are kept, these operations are answered as any other.
