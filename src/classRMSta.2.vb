@@ -292,8 +292,9 @@ Partial Public Class classRMSta
     Private Sub Javi(ByVal Callback As String, ByVal dt As DataTable, ByVal sMsg As String)
         If _clientApp Is Nothing OrElse _clientApp.IsDisposed Then Exit Sub
         If dt Is Nothing Then dt = New DataTable("Stanja")
-        Dim forma As Object = _clientApp
-        _clientApp.Invoke(New MethodInvoker(Sub() CallByName(forma, Callback, CallType.Method, dt, NullToPrazno(sMsg))))
+        ' The forms declare their callbacks Friend, which a late-bound call does not reach.
+        Dim metoda = _clientApp.GetType().GetMethod(Callback, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
+        _clientApp.Invoke(New MethodInvoker(Sub() metoda.Invoke(_clientApp, New Object() {dt, NullToPrazno(sMsg)})))
     End Sub
 
     ''' <summary>
@@ -385,8 +386,9 @@ Partial Public Class classRMSta
     Private Sub JaviDS(ByVal Callback As String, ByVal ds As DataSet, ByVal sMsg As String)
         If _clientApp Is Nothing OrElse _clientApp.IsDisposed Then Exit Sub
         If ds Is Nothing Then ds = New DataSet("SerBr")
-        Dim forma As Object = _clientApp
-        _clientApp.Invoke(New MethodInvoker(Sub() CallByName(forma, Callback, CallType.Method, ds, NullToPrazno(sMsg))))
+        ' The forms declare their callbacks Friend, which a late-bound call does not reach.
+        Dim metoda = _clientApp.GetType().GetMethod(Callback, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
+        _clientApp.Invoke(New MethodInvoker(Sub() metoda.Invoke(_clientApp, New Object() {ds, NullToPrazno(sMsg)})))
     End Sub
 
     ''' <summary>

@@ -80,7 +80,7 @@ Partial Public Class Store
                 If zaglavlja Then
                     If Convert.ToString(r("RMZ_SKLADISTE")) <> Convert.ToString(vrijednost("Konto")) Then Continue For
                     If Not {Nothing, "", "0"}.Contains(Convert.ToString(vrijednost("VD"))) AndAlso Convert.ToString(r("RMZ_VD")) <> Convert.ToString(vrijednost("VD")) Then Continue For
-                ElseIf Convert.ToString(r("RMZ_ID")) <> Convert.ToString(vrijednost("ZagID")) Then
+                ElseIf Convert.ToString(r("RMZ_ID")) <> Convert.ToString(If(vrijednost("ZagID"), vrijednost("ID_ili_Skladiste"))) Then
                     Continue For
                 End If
                 kopija.ImportRow(r)
@@ -100,7 +100,7 @@ Partial Public Class Store
         If Not ds.Tables.Contains(ime) Then ds.Tables.Add(ime).Columns.Add(If(ime = "tblRMZag", "RMZ_ID", "RMS_ID"), GetType(Integer))
         Dim t = ds.Tables(ime)
         ' A column for each value of the program's header/line object (of the type sent, else the first of that name).
-        If tip Is Nothing Then tip = AppDomain.CurrentDomain.GetAssemblies().Where(Function(a) Not a.IsDynamic).SelectMany(AddressOf Tipovi).FirstOrDefault(Function(x) x.Name = If(ime = "tblRMZag", "classRMZag", "classRMSta") AndAlso x.GetCustomAttribute(Of Runtime.Serialization.DataContractAttribute)() IsNot Nothing)
+        If tip Is Nothing Then tip = AppDomain.CurrentDomain.GetAssemblies().Where(Function(a) Not a.IsDynamic).SelectMany(AddressOf Tipovi).FirstOrDefault(Function(x) x.Name = If(ime = "tblRMZag", "classRMZag", "classRMSta") AndAlso Polja(x).Any())
         If tip IsNot Nothing Then
             For Each p In Polja(tip)
                 If Not t.Columns.Contains(p.Name.Substring(4)) Then t.Columns.Add(p.Name.Substring(4), If(Nullable.GetUnderlyingType(p.PropertyType), p.PropertyType))

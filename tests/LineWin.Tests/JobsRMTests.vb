@@ -45,21 +45,22 @@ Public Class JobsRMTests
                        Next
                        ds.WriteXml(Path.Combine(folder, porodica & ".xml"), XmlWriteMode.IgnoreSchema)
                    End Sub
-        pisi("Sklad", "tblSklad", {"SKL_ID", "SKL_NAZIV", "SKL_VRSTA_SKLADISTA", "SKL_AKTIVNO"},
-             {New Object() {1, "Veleprodaja centar", 1, 1}, New Object() {2, "Prodavnica 1", 2, 1}, New Object() {3, "Pogon proizvodnje", 3, 1}, New Object() {4, "Veleprodaja 2", 1, 1}})
+        pisi("Sklad", "tblSklad", {"SKL_ID", "SKL_NAZIV", "SKL_VRSTA_SKLADISTA", "SKL_AKTIVNO", "SKH_OBRJED"},
+             {New Object() {1, "Veleprodaja centar", 1, 1, "1"}, New Object() {2, "Prodavnica 1", 2, 1, "1"}, New Object() {3, "Pogon proizvodnje", 3, 1, "1"}, New Object() {4, "Veleprodaja 2", 1, 1, "1"}})
         pisi("SkladUserRights", "tblSkladUserRights", {"SUR_ID", "SUR_USERID", "SUR_SKLADISTE", "SUR_VRSTAPRAVA"},
              Enumerable.Range(1, 4).Select(Function(i) New Object() {i, GetUser.UserID, i, 4}).ToArray())
         pisi("Partneri", "tblPartneri", {"P_SIFRA", "P_NAZIV", "P_TIP", "P_Aktivno"}, {New Object() {"D1", "Dobavljac d.o.o.", "2", 1}})
         pisi("Konta", "tblKonta", {"K_KONTO", "K_OPISKONTA", "K_TIPKONTA", "K_Aktivno"},
              {New Object() {"4320", "Dobavljaci u zemlji", "153", 1}, New Object() {"2700", "Ulazni PDV", "0", 1}})
+        pisi("Tarife", "tblTarife", {"TAR_BROJ", "TAR_NAZIV", "TAR_POSTO"}, {New Object() {"E", "PDV 17%", "17"}})
         pisi("ObrJed", "tblObrJed", {"OJ_ID", "OJ_NAZIV", "OJ_Aktivno"}, {New Object() {"1", "Centrala", 1}})
         pisi("Artikli", "tblArtikli", {"ART_SIFRA", "ART_NAZIV", "ART_JM", "ART_GRUPA", "ART_TARIFA", "ART_VRSTA", "ART_AKTIVNO"},
              {New Object() {"A1", "Mlijeko", "l", "1", "E", "346", "true"}, New Object() {"A2", "Hljeb", "kom", "1", "E", "346", "true"}})
         pisi("SkladCijene_Stream", "tblSkladCijene", {"SKC_SKLADISTE", "SKC_SIFRA", "SKC_NC", "SKC_CIJENABEZ", "SKC_CIJENASA", "SKC_AKTIVNO"},
              (From s In {1, 2, 3, 4} From a In {({"A1", "1.00", "1.71", "2.00"}), ({"A2", "0.50", "0.85", "1.00"})} Select New Object() {s, a(0), a(1), a(2), a(3), "true"}).ToArray())
-        ' The firm's settings the documents read (home currency, the proposed suppliers' accounts), as its settings
+        ' The firm's settings the documents read (home currency, the proposed suppliers' accounts, in the VAT system), as its settings
         ' screen saves them.
-        pisi("MojaFirma", "MojaFirma", {"FirmaIme", "DomVal", "KontoDobavljacBHPravno", "KontoDobavljacSTPravno", "RTF"}, {New Object() {"Firma d.o.o.", "KM", "4320", "4320", ""}})
+        pisi("MojaFirma", "MojaFirma", {"FirmaIme", "DomVal", "KontoDobavljacBHPravno", "KontoDobavljacSTPravno", "RTF", "USistemuPDV"}, {New Object() {"Firma d.o.o.", "KM", "4320", "4320", "", "true"}})
         Return folder
     End Function
 
@@ -71,6 +72,7 @@ Public Class JobsRMTests
         classObrJed.QueueObrJed(1)
         classArtikal.QueueArtikli(1)
         classCjenovnik.QueueSkladCijene_Stream(1)
+        classTarife.QueueTarife(1)
         classDrzaveKantoniOpcine.QueueDrzave(1)
         classDrzaveKantoniOpcine.QueueKantoni(1)
         classDrzaveKantoniOpcine.QueueGradovi(1)
@@ -146,7 +148,6 @@ Public Class JobsRMTests
             k.ceNetoFaktVrijednostEUR.EditValue = 117D
             Assert.Equal(0, Zatvori(Sub() Klik(k.btnSnimiZag)))
             Assert.True(SacekajDok(Function() k.GVZag.RowCount = 1 AndAlso CInt(k.GVZag.GetFocusedRowCellValue(k.colRMZ_ID)) > 0))
-            Console.WriteLine("DBG pravo=" & CStr(GetType(KalkulacijeForm).GetField("trenutnoPravo", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(k)) & " skl=" & Convert.ToString(k.GVZag.GetFocusedRowCellValue(k.colRMZ_SKLADISTE)) & " cols=" & String.Join(",", CType(k.GCZag.DataSource, DataTable).Columns.Cast(Of DataColumn)().Take(8).Select(Function(c) c.ColumnName)))
             Assert.Equal(0, Zatvori(Sub() Klik(k.btnNovaStavka)))
             For Each s In {({"A1", 10D, 1.2D}), ({"A2", 20D, 0.6D})}
                 Assert.Equal(0, Unesi(k.txtSifraA, s(0)))
