@@ -94,7 +94,7 @@ Partial Public Class InventuraForm
     Dim clZag As classRMZag
     Dim clSta As classRMSta
     Private myArtikalStruktura As ArtikalStruktura
-    Dim xDTGodine As DataTable
+    Dim xDTGodine As New DataTable("Godine")
     ''' <summary>
     ''' Like the other thread fields, this needs a fresh Thread for every run, and any work on it
     ''' that updates the year lookup must marshal back to the UI thread.

@@ -56,8 +56,8 @@ Public Class JobsRMTests
         pisi("ObrJed", "tblObrJed", {"OJ_ID", "OJ_NAZIV", "OJ_Aktivno"}, {New Object() {"1", "Centrala", 1}})
         pisi("Artikli", "tblArtikli", {"ART_SIFRA", "ART_NAZIV", "ART_JM", "ART_GRUPA", "ART_TARIFA", "ART_VRSTA", "ART_AKTIVNO"},
              {New Object() {"A1", "Mlijeko", "l", "1", "E", "346", "true"}, New Object() {"A2", "Hljeb", "kom", "1", "E", "346", "true"}})
-        pisi("SkladCijene_Stream", "tblSkladCijene", {"SKC_SKLADISTE", "SKC_SIFRA", "SKC_NC", "SKC_CIJENABEZ", "SKC_CIJENASA", "SKC_AKTIVNO"},
-             (From s In {1, 2, 3, 4} From a In {({"A1", "1.00", "1.71", "2.00"}), ({"A2", "0.50", "0.85", "1.00"})} Select New Object() {s, a(0), a(1), a(2), a(3), "true"}).ToArray())
+        pisi("SkladCijene_Stream", "tblSkladCijene", {"SKC_SKLADISTE", "SKC_SIFRA", "SKC_NC", "SKC_CIJENABEZ", "SKC_CIJENASA", "SKC_AKTIVNO", "SKC_WEB_IDE", "SKC_MINMARZA"},
+             (From s In {1, 2, 3, 4} From a In {({"A1", "1.00", "1.71", "2.00"}), ({"A2", "0.50", "0.85", "1.00"})} Select New Object() {s, a(0), a(1), a(2), a(3), "true", "true", "0"}).ToArray())
         ' The firm's settings the documents read (home currency, the proposed suppliers' accounts, in the VAT system), as its settings
         ' screen saves them.
         pisi("MojaFirma", "MojaFirma", {"FirmaIme", "DomVal", "KontoDobavljacBHPravno", "KontoDobavljacSTPravno", "RTF", "USistemuPDV"}, {New Object() {"Firma d.o.o.", "KM", "4320", "4320", "", "true"}})
@@ -182,21 +182,7 @@ Public Class JobsRMTests
             Dim n = Otvori(Of NivelacijaForm)(f, f.rpVP, f.btnVPNivlecijaRS)
             Ucitana(n)
             Assert.True(SacekajDok(Function() n.GCZag.DataSource IsNot Nothing))
-            Dim dijalog As NivelacijaServisiForm = Nothing
-            Using t As New Timer With {.Interval = 100}
-                AddHandler t.Tick, Sub()
-                                       Dim d = Application.OpenForms.OfType(Of NivelacijaServisiForm)().FirstOrDefault()
-                                       If d Is Nothing OrElse dijalog IsNot Nothing Then Exit Sub
-                                       dijalog = d
-                                       d.cboVrsta.SelectedIndex = 2
-                                       d.memSifre.Text = "A1"
-                                       Klik(d.btnKreiraj)
-                                   End Sub
-                t.Start()
-                Klik(n.btnNovoZaglavlje)
-                t.Stop()
-            End Using
-            Assert.NotNull(dijalog)
+            Assert.True(NoviNaServeru(Sub() Klik(n.btnNovoZaglavlje), 2, "A1"))
             Assert.True(SacekajDok(Function() n.GVZag.RowCount = 1))
             Assert.Equal("1", CStr(n.GVZag.GetFocusedRowCellValue(n.colRMZ_DOK)))
             Assert.True(SacekajDok(Function() n.GVSta.RowCount = 1))
@@ -220,6 +206,80 @@ Public Class JobsRMTests
             Dim a2 = n.GVSta.LocateByValue(0, n.colRMS_SIFRA, "A2")
             Assert.Equal(1.1D, CDec(n.GVSta.GetRowCellValue(a2, n.colRMS_VPC)))
             Zatvori(Sub() n.Close())
+        End Using
+    End Sub
+
+    ' The dialog that has the server make a levelling/inventory header: its kind and codes, then Kreiraj.
+    Private Shared Function NoviNaServeru(ByVal otvori As Action, ByVal vrsta As Integer, ByVal sifre As String) As Boolean
+        Dim napravljen = False
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim d = Application.OpenForms.OfType(Of NivelacijaServisiForm)().FirstOrDefault()
+                                   If d Is Nothing OrElse napravljen Then Exit Sub
+                                   napravljen = True
+                                   d.cboVrsta.SelectedIndex = vrsta
+                                   d.memSifre.Text = sifre
+                                   Klik(d.btnKreiraj)
+                               End Sub
+            t.Start()
+            otvori()
+            t.Stop()
+        End Using
+        Return napravljen
+    End Function
+
+    ' A stock-taking in wholesale warehouse 1: the server makes the header alone (kind "header only"); a line without
+    ' its code is refused with a warning; two counted lines save; a new screen's reload reads them back.
+    <Fact>
+    Public Sub InventuraMakesItsHeaderOnTheServerAndSavesTwoCountedLines()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim n = Otvori(Of InventuraForm)(f, f.rpVP, f.btnVPInventura)
+            Ucitana(n)
+            Assert.True(SacekajDok(Function() n.GCZag.DataSource IsNot Nothing))
+            Assert.True(NoviNaServeru(Sub() Klik(n.btnNovoZaglavlje), 0, ""))
+            Assert.True(SacekajDok(Function() n.GVZag.RowCount = 1))
+            Assert.Equal(0, n.GVSta.RowCount)
+            Assert.Equal(0, Zatvori(Sub() Klik(n.btnNovaStavka)))
+            Assert.Equal(1, Zatvori(Sub() Klik(n.btnSnimiSta)))
+            For Each s In {({"A1", 7D}), ({"A2", 3D})}
+                Assert.Equal(0, Unesi(n.txtSifra, s(0)))
+                n.ceInvStanje.EditValue = s(1)
+                Assert.Equal(0, Zatvori(Sub() Klik(n.btnSnimiSta)))
+            Next
+            Assert.True(SacekajDok(Function() n.GVSta.RowCount = 2))
+            Zatvori(Sub() Klik(n.btnOtkaziSta))
+            Sacekaj(10)
+            Zatvori(Sub() n.Close())
+        End Using
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim n = Otvori(Of InventuraForm)(f, f.rpVP, f.btnVPInventura)
+            Ucitana(n)
+            Assert.True(SacekajDok(Function() n.GVZag.RowCount = 1))
+            Assert.True(SacekajDok(Function() n.GVSta.RowCount = 2))
+            Dim a1 = n.GVSta.LocateByValue(0, n.colRMS_SIFRA, "A1")
+            Assert.Equal(7D, CDec(n.GVSta.GetRowCellValue(a1, "RMS_GARANCIJA")))
+            Zatvori(Sub() n.Close())
+        End Using
+    End Sub
+
+    ' The calculations, levellings and stock-takings of the VP, MP and PRO pages are one screen each, of another kind:
+    ' each item opens its screen on its page's warehouse (VP 1, MP 2, PRO 3) and lists no header of another page's.
+    <Fact>
+    Public Sub DocumentItemsOfEachPageOpenTheirScreenOnThatPagesWarehouse()
+        Using f As New MainForm
+            Dim h = f.Handle
+            For Each par In {Tuple.Create(CObj(f.rpVP), CObj(f.btnVPKalkulacije), 1), Tuple.Create(CObj(f.rpMP), CObj(f.btnMPKalkulacije), 2), Tuple.Create(CObj(f.rpPRO), CObj(f.btnPROKalkulacije), 3),
+                             Tuple.Create(CObj(f.rpVP), CObj(f.btnVPNivlecijaRS), 1), Tuple.Create(CObj(f.rpMP), CObj(f.btnMPNivelacija), 2),
+                             Tuple.Create(CObj(f.rpVP), CObj(f.btnVPInventura), 1), Tuple.Create(CObj(f.rpMP), CObj(f.btnMPInventura), 2), Tuple.Create(CObj(f.rpPRO), CObj(f.btnPROInventura), 3)}
+                KlikniMeni(f, par.Item1, par.Item2)
+                Dim forma = f.MdiChildren.Single()
+                Ucitana(forma)
+                Assert.Equal(par.Item3, CInt(forma.GetType().GetField("_Konto", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(forma)))
+                Zatvori(Sub() forma.Close())
+                forma.Dispose()
+            Next
         End Using
     End Sub
 
