@@ -10,8 +10,9 @@ Partial Public Class classRMSta
     ''' <summary>Gives the arguments to the form's callback on the form's thread.</summary>
     Private Sub JaviArgumente(ByVal Callback As String, ByVal ParamArray Argumenti() As Object)
         If _clientApp Is Nothing OrElse _clientApp.IsDisposed Then Exit Sub
-        Dim forma As Object = _clientApp
-        _clientApp.Invoke(New MethodInvoker(Sub() CallByName(forma, Callback, CallType.Method, Argumenti)))
+        ' The forms declare their callbacks Friend, which a late-bound call does not reach.
+        Dim metoda = _clientApp.GetType().GetMethod(Callback, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
+        _clientApp.Invoke(New MethodInvoker(Sub() metoda.Invoke(_clientApp, Argumenti)))
     End Sub
 
     ''' <summary>

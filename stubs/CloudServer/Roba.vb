@@ -85,6 +85,13 @@ Partial Public Class Store
                 End If
                 kopija.ImportRow(r)
             Next
+            ' A transfer's list names its receiving warehouse (sent as RMZ_ISPORUKA_BROJ) and that side's fields.
+            If op.Name = "PopulateGridPrijenosniceZag" Then
+                kopija.Columns.Add("RMZ_SKLADISTE2", GetType(Integer)) : kopija.Columns.Add("SkladisteNaziv2") : kopija.Columns.Add("RMZ_TKM2") : kopija.Columns.Add("X", GetType(Integer))
+                For Each r As DataRow In kopija.Rows
+                    r("RMZ_SKLADISTE2") = r("RMZ_ISPORUKA_BROJ") : r("RMZ_TKM2") = r("RMZ_TKM") : r("X") = 0
+                Next
+            End If
             pogled.Tables.Add(kopija)
             Dim izlaz As New Dictionary(Of String, Object)
             If op.ReturnType IsNot Nothing Then izlaz("") = Napravi(op.ReturnType, "Result", pogled, VrstaOperacije.Citanje, Nothing)

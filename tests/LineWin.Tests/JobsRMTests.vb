@@ -106,6 +106,13 @@ Public Class JobsRMTests
         Return zatvoreno
     End Function
 
+    ' The windows of a shown screen and of the controls that take the answers of its threads (their BeginInvoke).
+    Private Shared Sub Prozori(ByVal ParamArray kontrole() As Control)
+        For Each c In kontrole
+            Dim h = c.Handle
+        Next
+    End Sub
+
     ' The screen's Load as Windows Forms raises it when the (here hidden) main window shows its MDI child.
     Private Shared Sub Ucitana(ByVal forma As Form)
         GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(forma, New Object() {EventArgs.Empty})
@@ -149,12 +156,17 @@ Public Class JobsRMTests
             Assert.Equal(0, Zatvori(Sub() Klik(k.btnSnimiZag)))
             Assert.True(SacekajDok(Function() k.GVZag.RowCount = 1 AndAlso CInt(k.GVZag.GetFocusedRowCellValue(k.colRMZ_ID)) > 0))
             Assert.Equal(0, Zatvori(Sub() Klik(k.btnNovaStavka)))
-            For Each s In {({"A1", 10D, 1.2D}), ({"A2", 20D, 0.6D})}
+            For Each s In {({"A1", 10D, 1.2D, 1.71D, 42.5D}), ({"A2", 20D, 0.6D, 0.85D, 41.7D})}
                 Assert.Equal(0, Unesi(k.txtSifraA, s(0)))
                 k.ceKolicinaA.EditValue = s(1)
                 Assert.Equal(0, Unesi(k.ceKolicinaA, CStr(s(1))))
                 k.ceFCA.EditValue = s(2)
                 Assert.Equal(0, Unesi(k.ceFCA, CStr(s(2))))
+                ' The selling price of the price list (the screen proposes it from the last purchase's info, which the
+                ' stand-in server does not compute), and the margin the screen works out from it.
+                k.ceVPCA.EditValue = s(3)
+                Assert.Equal(0, Unesi(k.ceVPCA, CStr(s(3))))
+                Assert.Equal(s(4), Math.Round(CDec(k.ceMarzaPosA.EditValue), 1))
                 Assert.Equal(0, Zatvori(Sub() Klik(k.btnSnimiSta)))
             Next
             Zatvori(Sub() Klik(k.btnOtkaziSta))
@@ -215,6 +227,9 @@ Public Class JobsRMTests
         Using t As New Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()
                                    Dim d = Application.OpenForms.OfType(Of NivelacijaServisiForm)().FirstOrDefault()
+                                   ' Any other window (a message) is closed: the test then fails, not hangs.
+                                   Dim druga = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal AndAlso Not TypeOf x Is NivelacijaServisiForm)
+                                   If druga IsNot Nothing Then Tekstovi.Add(Tekst(druga)) : Console.WriteLine("PORUKA " & Tekst(druga)) : druga.Close() : Exit Sub
                                    If d Is Nothing OrElse napravljen Then Exit Sub
                                    napravljen = True
                                    d.cboVrsta.SelectedIndex = vrsta
@@ -235,8 +250,11 @@ Public Class JobsRMTests
         Using f As New MainForm
             Dim h = f.Handle
             Dim n = Otvori(Of InventuraForm)(f, f.rpVP, f.btnVPInventura)
+            ' The list is handed to its grid by the grid's own BeginInvoke: the grid of a shown screen has its window.
+            Prozori(n, n.GCZag, n.TLV)
             Ucitana(n)
             Assert.True(SacekajDok(Function() n.GCZag.DataSource IsNot Nothing))
+            Console.WriteLine("DBG inv " & n.btnNovoZaglavlje.Enabled & " " & CStr(GetType(InventuraForm).GetField("_Konto", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(n)) & " " & CStr(GetType(InventuraForm).GetField("trenutnoPravo", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(n)))
             Assert.True(NoviNaServeru(Sub() Klik(n.btnNovoZaglavlje), 0, ""))
             Assert.True(SacekajDok(Function() n.GVZag.RowCount = 1))
             Assert.Equal(0, n.GVSta.RowCount)
@@ -255,6 +273,8 @@ Public Class JobsRMTests
         Using f As New MainForm
             Dim h = f.Handle
             Dim n = Otvori(Of InventuraForm)(f, f.rpVP, f.btnVPInventura)
+            ' The list is handed to its grid by the grid's own BeginInvoke: the grid of a shown screen has its window.
+            Prozori(n, n.GCZag, n.TLV)
             Ucitana(n)
             Assert.True(SacekajDok(Function() n.GVZag.RowCount = 1))
             Assert.True(SacekajDok(Function() n.GVSta.RowCount = 2))
