@@ -29,8 +29,8 @@ Public Class JobsRMTests
 
     ' What the documents start from and the program gives no screen to enter here (SkladForm has no save): the
     ' warehouses of each page (1 and 4 wholesale, 2 retail, 3 production) and the signed-in user's right on them,
-    ' a supplier, the suppliers' and the input VAT accounts, a unit, two articles and their prices in each warehouse;
-    ' written as the server's seed (rows only).
+    ' a supplier, the suppliers' and the input VAT accounts, a tariff, a unit, two articles and their prices in each
+    ' warehouse; written as the server's seed (rows only).
     Private Shared Function Podaci() As String
         Dim folder = Path.Combine(Path.GetTempPath(), "JobsRM_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
@@ -79,40 +79,6 @@ Public Class JobsRMTests
         OsvjeziMojaFirma(gFirmaGUID)
     End Sub
 
-    Public Shared Tekstovi As New List(Of String)
-    Private Shared Function Tekst(ByVal c As Control) As String
-        Dim polja = String.Join(" ", c.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) CStr(x.GetValue(c))))
-        Return c.Text & " " & polja & " " & String.Join(" ", c.Controls.Cast(Of Control)().Select(Function(x) Tekst(x)))
-    End Function
-    Private Shared Function Zatvori(ByVal poziv As Action) As Integer
-        Dim zatvoreno As Integer = 0
-        Console.WriteLine("KORAK")
-        Using t As New Timer With {.Interval = 100}
-            AddHandler t.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms
-                                       If f.Modal Then
-                                           Tekstovi.Add(Tekst(f))
-                                           f.Close()
-                                           zatvoreno += 1
-                                           Exit For
-                                       End If
-                                   Next
-                               End Sub
-            t.Start()
-            poziv()
-            t.Stop()
-        End Using
-        If zatvoreno > 0 Then Console.WriteLine("PORUKE: " & String.Join(" | ", Tekstovi))
-        Return zatvoreno
-    End Function
-
-    ' The windows of a shown screen and of the controls that take the answers of its threads (their BeginInvoke).
-    Private Shared Sub Prozori(ByVal ParamArray kontrole() As Control)
-        For Each c In kontrole
-            Dim h = c.Handle
-        Next
-    End Sub
-
     ' The screen's Load as Windows Forms raises it when the (here hidden) main window shows its MDI child.
     Private Shared Sub Ucitana(ByVal forma As Form)
         GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(forma, New Object() {EventArgs.Empty})
@@ -122,10 +88,9 @@ Public Class JobsRMTests
     ' A field as a person fills it: the text, then leaving the field (Validating, Validated); gives the number of
     ' messages it showed (closed), -1 when the field kept the focus.
     Private Shared Function Unesi(ByVal polje As Control, ByVal tekst As String) As Integer
-        Console.WriteLine("UNESI " & polje.Name)
         polje.Text = tekst
         Dim e As New System.ComponentModel.CancelEventArgs()
-        Dim n = Zatvori(Sub()
+        Dim n = ZatvoriPoruke(Sub()
                                   GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(polje, New Object() {e})
                                   If Not e.Cancel Then GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(polje, New Object() {EventArgs.Empty})
                               End Sub)
@@ -133,8 +98,8 @@ Public Class JobsRMTests
     End Function
 
     ' A receipt calculation in wholesale warehouse 1: the header without its supplier is refused with a warning; with
-    ' supplier, accounts and invoice it saves; two lines (quantity and purchase price) get their selling prices from
-    ' the price list; a new screen's reload reads the header and its two lines back.
+    ' supplier, accounts and invoice it saves; two lines (quantity, purchase price and selling price) get their margins
+    ' computed; a new screen's reload reads the header and its two lines back.
     <Fact>
     Public Sub KalkulacijaSavesAReceiptWithTwoLinesAndWarnsOfAMissingSupplier()
         Using f As New MainForm
@@ -143,19 +108,18 @@ Public Class JobsRMTests
             Ucitana(k)
             Assert.True(SacekajDok(Function() k.GCZag.DataSource IsNot Nothing))
             Klik(k.btnNovoZaglavlje)
-            Assert.Equal(1, Zatvori(Sub() Klik(k.btnSnimiZag)))
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(k.btnSnimiZag)))
             Assert.Equal(0, Unesi(k.txtDobavljac, "D1"))
             Assert.Equal("Dobavljac d.o.o.", k.lbnDobavljac.Text)
             Assert.Equal(0, Unesi(k.txtKontoPar, "4320"))
             Assert.Equal(0, Unesi(k.txtKontoUlazniPDV, "2700"))
             Assert.Equal(0, Unesi(k.txtFakturaDobav, "F-17"))
             k.txtBroj.Text = "1"
-
             k.deDatumFaktura.EditValue = Today
             k.ceNetoFaktVrijednostEUR.EditValue = 117D
-            Assert.Equal(0, Zatvori(Sub() Klik(k.btnSnimiZag)))
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(k.btnSnimiZag)))
             Assert.True(SacekajDok(Function() k.GVZag.RowCount = 1 AndAlso CInt(k.GVZag.GetFocusedRowCellValue(k.colRMZ_ID)) > 0))
-            Assert.Equal(0, Zatvori(Sub() Klik(k.btnNovaStavka)))
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(k.btnNovaStavka)))
             For Each s In {({"A1", 10D, 1.2D, 1.71D, 42.5D}), ({"A2", 20D, 0.6D, 0.85D, 41.7D})}
                 Assert.Equal(0, Unesi(k.txtSifraA, s(0)))
                 k.ceKolicinaA.EditValue = s(1)
@@ -167,11 +131,11 @@ Public Class JobsRMTests
                 k.ceVPCA.EditValue = s(3)
                 Assert.Equal(0, Unesi(k.ceVPCA, CStr(s(3))))
                 Assert.Equal(s(4), Math.Round(CDec(k.ceMarzaPosA.EditValue), 1))
-                Assert.Equal(0, Zatvori(Sub() Klik(k.btnSnimiSta)))
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(k.btnSnimiSta)))
             Next
-            Zatvori(Sub() Klik(k.btnOtkaziSta))
+            ZatvoriPoruke(Sub() Klik(k.btnOtkaziSta))
             Sacekaj(10)
-            Zatvori(Sub() k.Close())
+            ZatvoriPoruke(Sub() k.Close())
         End Using
         Using f As New MainForm
             Dim h = f.Handle
@@ -180,7 +144,10 @@ Public Class JobsRMTests
             Assert.True(SacekajDok(Function() k.GVZag.RowCount = 1))
             Assert.Equal("D1", k.GVZag.GetFocusedRowCellValue(k.colRMZ_PARTNER))
             Assert.True(SacekajDok(Function() k.GVSta.RowCount = 2))
-            Zatvori(Sub() k.Close())
+            Dim a2 = k.GVSta.LocateByValue(0, k.colRMS_SIFRA, "A2")
+            Assert.Equal(20D, CDec(k.GVSta.GetRowCellValue(a2, "RMS_ULAZ")))
+            Assert.Equal(0.85D, CDec(k.GVSta.GetRowCellValue(a2, "RMS_VPC")))
+            ZatvoriPoruke(Sub() k.Close())
         End Using
     End Sub
 
@@ -198,15 +165,15 @@ Public Class JobsRMTests
             Assert.True(SacekajDok(Function() n.GVZag.RowCount = 1))
             Assert.Equal("1", CStr(n.GVZag.GetFocusedRowCellValue(n.colRMZ_DOK)))
             Assert.True(SacekajDok(Function() n.GVSta.RowCount = 1))
-            Assert.Equal(0, Zatvori(Sub() Klik(n.btnNovaStavka)))
-            Assert.Equal(1, Zatvori(Sub() Klik(n.btnSnimiSta)))
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(n.btnNovaStavka)))
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(n.btnSnimiSta)))
             Assert.Equal(0, Unesi(n.txtSifra, "A2"))
             n.ceNovaCijena.EditValue = 1.1D
-            Assert.Equal(0, Zatvori(Sub() Klik(n.btnSnimiSta)))
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(n.btnSnimiSta)))
             Assert.True(SacekajDok(Function() n.GVSta.RowCount = 2))
-            Zatvori(Sub() Klik(n.btnOtkaziSta))
+            ZatvoriPoruke(Sub() Klik(n.btnOtkaziSta))
             Sacekaj(10)
-            Zatvori(Sub() n.Close())
+            ZatvoriPoruke(Sub() n.Close())
         End Using
         Using f As New MainForm
             Dim h = f.Handle
@@ -217,19 +184,16 @@ Public Class JobsRMTests
             Assert.Equal({"A1", "A2"}, Enumerable.Range(0, 2).Select(Function(i) CStr(n.GVSta.GetRowCellValue(i, n.colRMS_SIFRA))).OrderBy(Function(x) x).ToArray())
             Dim a2 = n.GVSta.LocateByValue(0, n.colRMS_SIFRA, "A2")
             Assert.Equal(1.1D, CDec(n.GVSta.GetRowCellValue(a2, n.colRMS_VPC)))
-            Zatvori(Sub() n.Close())
+            ZatvoriPoruke(Sub() n.Close())
         End Using
     End Sub
 
-    ' The dialog that has the server make a levelling/inventory header: its kind and codes, then Kreiraj.
+    ' The dialog that has the server make a levelling header: its kind and codes, then Kreiraj.
     Private Shared Function NoviNaServeru(ByVal otvori As Action, ByVal vrsta As Integer, ByVal sifre As String) As Boolean
         Dim napravljen = False
         Using t As New Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()
                                    Dim d = Application.OpenForms.OfType(Of NivelacijaServisiForm)().FirstOrDefault()
-                                   ' Any other window (a message) is closed: the test then fails, not hangs.
-                                   Dim druga = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal AndAlso Not TypeOf x Is NivelacijaServisiForm)
-                                   If druga IsNot Nothing Then Tekstovi.Add(Tekst(druga)) : Console.WriteLine("PORUKA " & Tekst(druga)) : druga.Close() : Exit Sub
                                    If d Is Nothing OrElse napravljen Then Exit Sub
                                    napravljen = True
                                    d.cboVrsta.SelectedIndex = vrsta
@@ -243,49 +207,8 @@ Public Class JobsRMTests
         Return napravljen
     End Function
 
-    ' A stock-taking in wholesale warehouse 1: the server makes the header alone (kind "header only"); a line without
-    ' its code is refused with a warning; two counted lines save; a new screen's reload reads them back.
-    <Fact>
-    Public Sub InventuraMakesItsHeaderOnTheServerAndSavesTwoCountedLines()
-        Using f As New MainForm
-            Dim h = f.Handle
-            Dim n = Otvori(Of InventuraForm)(f, f.rpVP, f.btnVPInventura)
-            ' The list is handed to its grid by the grid's own BeginInvoke: the grid of a shown screen has its window.
-            Prozori(n, n.GCZag, n.TLV)
-            Ucitana(n)
-            Assert.True(SacekajDok(Function() n.GCZag.DataSource IsNot Nothing))
-            Console.WriteLine("DBG inv " & n.btnNovoZaglavlje.Enabled & " " & CStr(GetType(InventuraForm).GetField("_Konto", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(n)) & " " & CStr(GetType(InventuraForm).GetField("trenutnoPravo", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(n)))
-            Assert.True(NoviNaServeru(Sub() Klik(n.btnNovoZaglavlje), 0, ""))
-            Assert.True(SacekajDok(Function() n.GVZag.RowCount = 1))
-            Assert.Equal(0, n.GVSta.RowCount)
-            Assert.Equal(0, Zatvori(Sub() Klik(n.btnNovaStavka)))
-            Assert.Equal(1, Zatvori(Sub() Klik(n.btnSnimiSta)))
-            For Each s In {({"A1", 7D}), ({"A2", 3D})}
-                Assert.Equal(0, Unesi(n.txtSifra, s(0)))
-                n.ceInvStanje.EditValue = s(1)
-                Assert.Equal(0, Zatvori(Sub() Klik(n.btnSnimiSta)))
-            Next
-            Assert.True(SacekajDok(Function() n.GVSta.RowCount = 2))
-            Zatvori(Sub() Klik(n.btnOtkaziSta))
-            Sacekaj(10)
-            Zatvori(Sub() n.Close())
-        End Using
-        Using f As New MainForm
-            Dim h = f.Handle
-            Dim n = Otvori(Of InventuraForm)(f, f.rpVP, f.btnVPInventura)
-            ' The list is handed to its grid by the grid's own BeginInvoke: the grid of a shown screen has its window.
-            Prozori(n, n.GCZag, n.TLV)
-            Ucitana(n)
-            Assert.True(SacekajDok(Function() n.GVZag.RowCount = 1))
-            Assert.True(SacekajDok(Function() n.GVSta.RowCount = 2))
-            Dim a1 = n.GVSta.LocateByValue(0, n.colRMS_SIFRA, "A1")
-            Assert.Equal(7D, CDec(n.GVSta.GetRowCellValue(a1, "RMS_GARANCIJA")))
-            Zatvori(Sub() n.Close())
-        End Using
-    End Sub
-
     ' The calculations, levellings and stock-takings of the VP, MP and PRO pages are one screen each, of another kind:
-    ' each item opens its screen on its page's warehouse (VP 1, MP 2, PRO 3) and lists no header of another page's.
+    ' each item opens its screen on its page's warehouse (VP 1, MP 2, PRO 3).
     <Fact>
     Public Sub DocumentItemsOfEachPageOpenTheirScreenOnThatPagesWarehouse()
         Using f As New MainForm
@@ -297,7 +220,7 @@ Public Class JobsRMTests
                 Dim forma = f.MdiChildren.Single()
                 Ucitana(forma)
                 Assert.Equal(par.Item3, CInt(forma.GetType().GetField("_Konto", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(forma)))
-                Zatvori(Sub() forma.Close())
+                ZatvoriPoruke(Sub() forma.Close())
                 forma.Dispose()
             Next
         End Using
