@@ -18,6 +18,7 @@ Partial Public Class Store
                              ulaz.TryGetValue(k, v)
                              Return v
                          End Function
+        If Not {"SaveZag", "SaveSta", "Nivelacija_Nova", "Inventura_Nova", "InventuraPeriodicna_Nova"}.Concat(RobnaZaglavlja).Concat(RobneStavke).Contains(op.Name) Then Return Nothing
         SyncLock _lock
             Dim ds = Kept(firma, "Robno", True)
             Select Case op.Name

@@ -77,6 +77,9 @@ Public Class JobsRMTests
         classDrzaveKantoniOpcine.QueueKantoni(1)
         classDrzaveKantoniOpcine.QueueGradovi(1)
         OsvjeziMojaFirma(gFirmaGUID)
+        ' The prices come on the refresh's own thread: the seeded ones of the four warehouses.
+        SacekajDok(Function() classCjenovnik.cacheSkladCijene IsNot Nothing AndAlso classCjenovnik.cacheSkladCijene.Columns.Contains("SKC_WEB_IDE") AndAlso
+                              classCjenovnik.cacheSkladCijene.Select("SKC_WEB_IDE = true").Length = 8)
     End Sub
 
     ' The screen's Load as Windows Forms raises it when the (here hidden) main window shows its MDI child.
