@@ -1,4 +1,4 @@
-' Stand-in cloud server: the goods documents (calculations, levellings, inventories, transfers). Their headers and
+' Stand-in cloud server: the goods documents (calculations, levellings, inventories, transfers, invoices). Their headers and
 ' lines come as the program's classRMZag / classRMSta objects (properties P01_RMZ_ID ..., F02_SKL_NAZIV ...) and
 ' are kept as rows of tblRMZag / tblRMSta (columns named without the Pnn_/Fnn_ prefix) of the family "Robno";
 ' the screens' header reads give the rows of their warehouse and kind, the line reads those of their header. The new
@@ -8,8 +8,8 @@ Imports System.Reflection
 
 Partial Public Class Store
 
-    Private Shared ReadOnly RobnaZaglavlja As String() = {"PopulateGridKalkZag", "PopulateGridNivInvZag", "PopulateGridPrijenosniceZag", "PopulateGridOstaliZag"}
-    Private Shared ReadOnly RobneStavke As String() = {"PopulateGridKalkSta", "PopulateGridNivelacijeStaByte", "PopulateGridInventureStaByte", "PopulateGridPrijenosniceSta", "PopulateGridOstaliSta"}
+    Private Shared ReadOnly RobnaZaglavlja As String() = {"PopulateGridKalkZag", "PopulateGridNivInvZag", "PopulateGridPrijenosniceZag", "PopulateGridOstaliZag", "PopulateGridFaktZagByte"}
+    Private Shared ReadOnly RobneStavke As String() = {"PopulateGridKalkSta", "PopulateGridNivelacijeStaByte", "PopulateGridInventureStaByte", "PopulateGridPrijenosniceSta", "PopulateGridOstaliSta", "PopulateGridFaktSta"}
 
     ''' <summary>The answer of a goods-document operation, or Nothing for any other operation.</summary>
     Private Function Robno(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
