@@ -18,7 +18,12 @@ Partial Public Class Store
                              ulaz.TryGetValue(k, v)
                              Return v
                          End Function
-        If Not {"SaveZag", "SaveSta", "Nivelacija_Nova", "Inventura_Nova", "InventuraPeriodicna_Nova"}.Concat(RobnaZaglavlja).Concat(RobneStavke).Contains(op.Name) Then Return Nothing
+        If op.Contract = "ICloudRM" AndAlso (op.Name = "LoadZag" OrElse op.Name = "LoadSta") Then
+        ElseIf Not {"SaveZag", "SaveSta", "Nivelacija_Nova", "Inventura_Nova", "InventuraPeriodicna_Nova"}.Concat(RobnaZaglavlja).Concat(RobneStavke).Contains(op.Name) Then
+            Return Nothing
+        End If
+        ' A till's receipt (CloudRMPOS SaveZag) sends tables, not the header object (Store.vb keeps it).
+        If op.Contract = "ICloudRMPOS" AndAlso op.Name = "SaveZag" Then Return Nothing
         SyncLock _lock
             Dim ds = Kept(firma, "Robno", True)
             Select Case op.Name
@@ -72,13 +77,16 @@ Partial Public Class Store
                     Next
                     Return New Dictionary(Of String, Object) From {{"", id}, {"sMessage", ""}}
             End Select
-            Dim zaglavlja = RobnaZaglavlja.Contains(op.Name)
-            If Not zaglavlja AndAlso Not RobneStavke.Contains(op.Name) Then Return Nothing
+            Dim zaglavlja = RobnaZaglavlja.Contains(op.Name) OrElse op.Name = "LoadZag"
+            If Not zaglavlja AndAlso Not RobneStavke.Contains(op.Name) AndAlso op.Name <> "LoadSta" Then Return Nothing
             Dim izvor = RobnaTabela(ds, If(zaglavlja, "tblRMZag", "tblRMSta"))
             Dim pogled As New DataSet("Robno")
             Dim kopija = izvor.Clone()
             For Each r As DataRow In izvor.Rows
-                If zaglavlja Then
+                If op.Name.StartsWith("Load") Then
+                    ' One header or line (Niz: its id).
+                    If Convert.ToString(r(0)) <> Convert.ToString(vrijednost("Niz")) Then Continue For
+                ElseIf zaglavlja Then
                     If Convert.ToString(r("RMZ_SKLADISTE")) <> Convert.ToString(vrijednost("Konto")) Then Continue For
                     If Not {Nothing, "", "0"}.Contains(Convert.ToString(vrijednost("VD"))) AndAlso Convert.ToString(r("RMZ_VD")) <> Convert.ToString(vrijednost("VD")) Then Continue For
                 ElseIf Convert.ToString(r("RMZ_ID")) <> Convert.ToString(If(vrijednost("ZagID"), vrijednost("ID_ili_Skladiste"))) Then

@@ -147,41 +147,36 @@ Partial Public Class Store
                 Case "GK_SS_PocStanje_Byte", "GK_SS_PocStanje_Byte_ObrJed" : If CInt(ulaz("iVrsta")) = 1 Then Return New Dictionary(Of String, Object) From {{"", Zip.Spakuj(PocetnoStanje(firma, CInt(Val(ulaz("xGodina"))), op.Name.EndsWith("ObrJed")))}, {"sMessage", ""}}
             End Select
         End If
-        ' A till's receipt (CloudRMPOS SaveZag): the server makes the header's id, which the receipt's lines and payments
-        ' take (kept as the invoices' lines); the invoice lines' read (PopulateGridFaktSta) gives those of one receipt.
+        ' A till's receipt (CloudRMPOS SaveZag): the server makes the header's id, which the receipt's lines take (kept as
+        ' the goods documents' lines, Roba.vb, which the invoice lines' read gives back) and its payments (family FaktSta).
         If op.Contract = "ICloudRMPOS" AndAlso op.Name = "SaveZag" Then
             SyncLock _lock
-                Dim ds = Kept(firma, "FaktSta", True)
-                Dim zag = If(_brojaci.ContainsKey(firma & "|RMZag"), _brojaci(firma & "|RMZag"), 0) + 1
-                _brojaci(firma & "|RMZag") = zag
-                Dim brojac = Math.Max(If(_brojaci.ContainsKey(firma & "|FaktSta"), _brojaci(firma & "|FaktSta"), 0), NajveciId(ds))
-                For Each t In {CType(ulaz("dtSta"), DataTable), CType(ulaz("dtNP"), DataTable)}.Where(Function(x) x IsNot Nothing).Select(Function(x) x.Copy())
-                    For Each r As DataRow In t.Rows
+                Dim ds = Kept(firma, "Robno", True)
+                Dim zag = NajveciId(ds) + 1
+                RobnaTabela(ds, "tblRMZag").Rows.Add(zag)
+                Dim stavke = RobnaTabela(ds, "tblRMSta")
+                If ulaz("dtSta") IsNot Nothing Then
+                    For Each r As DataRow In CType(ulaz("dtSta"), DataTable).Rows
+                        Dim n = stavke.NewRow()
+                        For Each c As DataColumn In r.Table.Columns
+                            If stavke.Columns.Contains(c.ColumnName) Then n(c.ColumnName) = r(c)
+                        Next
+                        n(0) = NajveciId(ds) + 1 : n("RMZ_ID") = zag
+                        stavke.Rows.Add(n)
+                    Next
+                End If
+                If ulaz("dtNP") IsNot Nothing Then
+                    Dim placanja = CType(ulaz("dtNP"), DataTable).Copy()
+                    For Each r As DataRow In placanja.Rows
                         r("RMZ_ID") = zag
                     Next
-                    Spoji(ds, t, brojac, New Dictionary(Of String, Object))
-                Next
-                _brojaci(firma & "|FaktSta") = brojac
+                    Dim brojac = NajveciId(Kept(firma, "FaktSta", True))
+                    Spoji(Kept(firma, "FaktSta", True), placanja, brojac, New Dictionary(Of String, Object))
+                End If
                 _poslaniKljuc = Nothing
                 Return New Dictionary(Of String, Object) From {{"", Napravi(op.ReturnType, "Result", ds, VrstaOperacije.Snimanje, zag)}}
             End SyncLock
-        ElseIf op.Name = "PopulateGridFaktSta" AndAlso Kept(firma, "FaktSta", False) IsNot Nothing AndAlso Kept(firma, "FaktSta", False).Tables.Cast(Of DataTable)().Any(Function(t) t.Columns.Contains("RMZ_ID") AndAlso t.Select("RMZ_ID = " & CInt(ulaz("ZagID"))).Length > 0) Then
-            SyncLock _lock
-                Dim pogled = NapraviPogled(Kept(firma, "FaktSta", False), "FaktSta", New List(Of KeyValuePair(Of String, Object)) From {New KeyValuePair(Of String, Object)("RMZ_ID", ulaz("ZagID"))}, Nothing)
-                Return New Dictionary(Of String, Object) From {{"", Napravi(op.ReturnType, "Result", pogled, VrstaOperacije.Citanje, Nothing)}}
-            End SyncLock
         End If
-        ' A goods document's header (SaveZag's clZag) and line (SaveSta's clSta) are kept as rows of RMZag and RMSta;
-        ' the invoices' reads give back the headers of one kind (VD), the lines of one header (ZagID), one header or line (Niz).
-        If ulaz.ContainsKey("clZag") OrElse ulaz.ContainsKey("clSta") Then Return SnimiDokument(firma, op, If(ulaz.ContainsKey("clZag"), ulaz("clZag"), ulaz("clSta")), If(ulaz.ContainsKey("clZag"), "RMZag", "RMSta"))
-        Dim citanje As String() = Nothing
-        Select Case op.Name
-            Case "PopulateGridFaktZagByte" : citanje = {"RMZag", "RMZ_VD", "VD"}
-            Case "PopulateGridFaktSta" : citanje = {"RMSta", "RMZ_ID", "ZagID"}
-            Case "LoadZag" : If op.Contract = "ICloudRM" Then citanje = {"RMZag", "RMZ_ID", "Niz"}
-            Case "LoadSta" : If op.Contract = "ICloudRM" Then citanje = {"RMSta", "RMS_ID", "Niz"}
-        End Select
-        If citanje IsNot Nothing Then Return New Dictionary(Of String, Object) From {{"", Napravi(op.ReturnType, "Result", Dokumenti(firma, citanje(0), citanje(1), ulaz(citanje(2))), vrsta, Nothing)}, {"sMessage", ""}}
         ' The service price list: the kept services (ART_VRSTA 347) with their prices (ART_MASA, ART_MASABRUTO) and their
         ' income account's name; KojeStavke 0 and 1 take those for outgoing or incoming invoices (ART_DANITRAJANJA), 2 all.
         If op.Name = "FUCjenovnik_PopulateGrid" Then Return New Dictionary(Of String, Object) From {{"", Usluge(firma, CInt(ulaz("KojeStavke")))}}
@@ -282,40 +277,6 @@ Partial Public Class Store
             Next
         End SyncLock
         Return izlaz
-    End Function
-
-    ''' <summary>Keeps a document's header or line object as one row, its columns named as the grids read them (P01_RMZ_ID as RMZ_ID); a new one (id 0 or less) gets the next free id; the answer gives the old and the new id.</summary>
-    Private Function SnimiDokument(firma As String, op As Operacija, o As Object, porodica As String) As Dictionary(Of String, Object)
-        Dim svojstva = o.GetType().GetProperties().Where(Function(p) p.GetIndexParameters().Length = 0 AndAlso (p.PropertyType.IsPrimitive OrElse {GetType(String), GetType(Decimal), GetType(Date), GetType(Guid)}.Contains(p.PropertyType))).ToList()
-        Dim t As New DataTable("tbl" & porodica)
-        For Each p In svojstva
-            Dim ime = p.Name.Substring(p.Name.IndexOf("_"c) + 1)
-            If Not t.Columns.Contains(ime) Then t.Columns.Add(ime, p.PropertyType)
-        Next
-        Dim red = t.NewRow()
-        For Each p In svojstva
-            red(p.Name.Substring(p.Name.IndexOf("_"c) + 1)) = If(p.GetValue(o), DBNull.Value)
-        Next
-        t.Rows.Add(red)
-        Dim stari = t.Rows(0)(0), novi As Object
-        SyncLock _lock
-            Dim ds = Kept(firma, porodica, True)
-            Dim brojac = Math.Max(If(_brojaci.ContainsKey(firma & "|" & porodica), _brojaci(firma & "|" & porodica), 0), NajveciId(ds))
-            novi = Spoji(ds, t, brojac, New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase))
-            _brojaci(firma & "|" & porodica) = brojac
-        End SyncLock
-        Dim odgovor = Activator.CreateInstance(op.ReturnType)
-        op.ReturnType.GetField("newID").SetValue(odgovor, CInt(novi))
-        op.ReturnType.GetField("oldID").SetValue(odgovor, CInt(stari))
-        op.ReturnType.GetField("sOdgovor").SetValue(odgovor, "")
-        Return New Dictionary(Of String, Object) From {{"", odgovor}}
-    End Function
-
-    ''' <summary>The kept rows of a document family whose column kolona holds the value sent.</summary>
-    Private Function Dokumenti(firma As String, porodica As String, kolona As String, vrijednost As Object) As DataSet
-        SyncLock _lock
-            Return NapraviPogled(Kept(firma, porodica, False), porodica, New List(Of KeyValuePair(Of String, Object)) From {New KeyValuePair(Of String, Object)(kolona, vrijednost)}, Nothing)
-        End SyncLock
     End Function
 
     ''' <summary>The kept services of the price list, with the columns the list shows beside the article's own.</summary>
@@ -438,9 +399,9 @@ Partial Public Class Store
         Next
         odgovor.Tables.Add("NP").Columns.Add("NP_NAZIV")
         SyncLock _lock
-            Dim z = Kept(firma, "RMZag", False).Tables(0).Select("RMZ_ID = " & fazID).FirstOrDefault()
+            Dim z = RobnaTabela(Kept(firma, "Robno", True), "tblRMZag").Select("RMZ_ID = " & fazID).FirstOrDefault()
             If z Is Nothing Then Return odgovor
-            For Each s In Kept(firma, "RMSta", False).Tables(0).Select("RMZ_ID = " & fazID)
+            For Each s In RobnaTabela(Kept(firma, "Robno", True), "tblRMSta").Select("RMZ_ID = " & fazID)
                 Dim red = t.NewRow()
                 For Each k In IspisKolone.Where(Function(x) x(1) <> "")
                     Dim izvor = If(z.Table.Columns.Contains(k(1)), z(k(1)), If(s.Table.Columns.Contains(k(1)), s(k(1)), DBNull.Value))
