@@ -495,9 +495,10 @@ Partial Public Class FaktureForm
     ''' <summary>Empties the header editors that LoadZaglavlje fills.</summary>
     Private Sub ClearZaglavlje()
         For Each t As Control In New Control() {txtBroj, txtObrJed, lbnObrJed, txtNapomena, txtKupac, lbnKupac, txtKontoPar, lbnKontoPar, txtPrimalac, txtPrimalacOpis,
-                                                 txtDpoDani, txtOtpremnica, txtBF, txtRF, txtOznaka, txtBrojIsporuke, txtVozac, lbnVozac, txtNarudzba}
+                                                 txtDpoDani, txtOtpremnica, txtBF, txtRF, txtOznaka, txtVozac, lbnVozac, txtNarudzba}
             t.Text = String.Empty
         Next
+        txtBrojIsporuke.Text = 0
         deDatum.EditValue = Nothing
         deDPO.EditValue = Nothing
         deDatumOtpreme.EditValue = Nothing
@@ -538,6 +539,7 @@ Partial Public Class FaktureForm
         isNew = True
         clZag = New classRMZag
         zagid = NewInt()
+        PopulateGridNacinaPlacanja(zagid)
         deDatum.EditValue = FMDT(Now(), Microsoft.VisualBasic.DateFormat.ShortDate)
         txtBroj.Text = clZag.DajMiNoviBrojFakture(_Konto, Year(Now()), vrstaDokumenta, False, "")
         myFazRowIndex = 0
@@ -553,6 +555,7 @@ Partial Public Class FaktureForm
         SetHourGlass(True)
         ClearZaglavlje()
         LoadZaglavlje()
+        PopulateGridNacinaPlacanja(zagid)
         isNew = False
         LockBasicWindow(1)
         txtBroj.Focus()

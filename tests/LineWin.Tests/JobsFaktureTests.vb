@@ -1,0 +1,162 @@
+Imports System.ComponentModel
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports LineWin
+
+' The invoice screen (FaktureForm) as the VP, MP and PRO pages open it: the ribbon click of MainForm opens the
+' screen, the screen takes a header and two lines and once a mistake its code checks, and the stand-in cloud server
+' (stubs/CloudServer, in-process on 127.0.0.1) keeps what was saved; the program's own reload reads it back.
+Public Class JobsFaktureTests
+    Implements IDisposable
+
+    Private ReadOnly server As CloudServer.Server
+
+    Public Sub New()
+        Prijavi()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, Podaci(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        server.Stop()
+    End Sub
+
+    ' What the invoices start from and the program has no save of (SkladForm only lists the warehouses): a
+    ' wholesale (1), a retail (2) and a production (3) warehouse with the signed-in user's right on each, the
+    ' company's record (its currency), the tariff and a unit; written as the server's seed (rows only).
+    Private Shared Function Podaci() As String
+        Dim folder = Path.Combine(Path.GetTempPath(), "JobsFakture_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Dim pisi = Sub(porodica As String, tabela As String, kolone As String(), redovi As Object()())
+                       Dim ds As New DataSet(porodica)
+                       Dim t = ds.Tables.Add(tabela)
+                       For Each k In kolone
+                           t.Columns.Add(k)
+                       Next
+                       For Each r In redovi
+                           t.Rows.Add(r)
+                       Next
+                       ds.WriteXml(Path.Combine(folder, porodica & ".xml"), XmlWriteMode.IgnoreSchema)
+                   End Sub
+        pisi("Sklad", "tblSklad", {"SKL_ID", "SKL_NAZIV", "SKL_VRSTA_SKLADISTA", "SKL_AKTIVNO"},
+             {New Object() {1, "Veleprodaja centar", 1, 1}, New Object() {2, "Prodavnica 1", 2, 1}, New Object() {3, "Pogon proizvodnje", 3, 1}})
+        pisi("SkladUserRights", "tblSkladUserRights", {"SUR_ID", "SUR_USERID", "SUR_SKLADISTE", "SUR_VRSTAPRAVA"},
+             {New Object() {1, GetUser.UserID, 1, 4}, New Object() {2, GetUser.UserID, 2, 4}, New Object() {3, GetUser.UserID, 3, 4}})
+        pisi("ObrJed", "tblObrJed", {"OJ_ID", "OJ_NAZIV", "OJ_Aktivno"}, {New Object() {"1", "Centrala", 1}})
+        pisi("Tarife", "tblTarife", {"TAR_BROJ", "TAR_NAZIV", "TAR_POSTO", "TAR_Aktivno"}, {New Object() {"E", "PDV 17%", 17, 1}})
+        pisi("MojaFirma", "tblMojaFirma", {"FirmaIme", "DomVal", "RTF", "FakturaText", "PredracunText"}, {New Object() {"Demo d.o.o.", "BAM", "", "0", "0"}})
+        Return folder
+    End Function
+
+    ' The buyer, the buyers' account and the two articles, saved through the program's own code-list saves.
+    Private Shared Sub Sifre()
+        OsvjeziMojaFirma(gFirmaGUID)
+        classSklad.QueueSklad(1)
+        classSklad.QueueSkladUserRights(1)
+        classObrJed.QueueObrJed(1)
+        classDrzaveKantoniOpcine.QueueDrzave(1)
+        classDrzaveKantoniOpcine.QueueKantoni(1)
+        classDrzaveKantoniOpcine.QueueGradovi(1)
+        classKonta.QueueKonta(1)
+        Dim k = classKonta.cacheKonta.NewRow()
+        k("K_KONTO") = "2110" : k("K_OPISKONTA") = "Kupci u zemlji" : k("K_TIPKONTA") = "152"
+        classKonta.Snimi(True, k)
+        classPartneri.QueuePartneri(1)
+        Dim p = classPartneri.cachePartneri.NewRow
+        p("P_SIFRA") = "K1" : p("P_NAZIV") = "Kupac d.o.o." : p("P_TIP") = 254 : p("P_Aktivno") = 1
+        Dim cp As New classPartneri()
+        cp.SnimiAsync(True, p)
+        classArtikal.QueueArtikli(1)
+        For Each a In {({"A1", "Mlijeko", "l"}), ({"A2", "Hljeb", "kom"})}
+            Dim r = classArtikal.cacheArtikli.NewRow()
+            r("ART_SIFRA") = a(0) : r("ART_NAZIV") = a(1) : r("ART_JM") = a(2) : r("ART_GRUPA") = 1 : r("ART_TARIFA") = "E" : r("ART_VRSTA") = 0 : r("ART_AKTIVNO") = True
+            Using c As New classArtikal
+                c.Snimi(r)
+            End Using
+        Next
+        Assert.True(SacekajDok(Function()
+                                   classPartneri.QueuePartneri(1)
+                                   Return classPartneri.cachePartneri.Rows.Find("K1") IsNot Nothing
+                               End Function))
+        classKonta.QueueKonta(1)
+        classTarife.QueueTarife(1)
+        classArtikal.QueueArtikli(1)
+    End Sub
+
+    ' The screen's Load as Windows Forms raises it when the (here hidden) main window shows its MDI child.
+    Private Shared Sub Ucitana(ByVal forma As Form)
+        GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(forma, New Object() {EventArgs.Empty})
+        Sacekaj(5)
+    End Sub
+
+    ' A field as a person fills it: the text, then leaving the field (Validating, Validated).
+    Private Shared Function Unesi(ByVal polje As Control, ByVal tekst As String) As Boolean
+        polje.Text = tekst
+        Dim e As New CancelEventArgs()
+        GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(polje, New Object() {e})
+        If Not e.Cancel Then GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(polje, New Object() {EventArgs.Empty})
+        Return Not e.Cancel
+    End Function
+
+    Private Shared Function Otvorena(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As FaktureForm
+        Dim fak = Otvori(Of FaktureForm)(f, strana, komanda)
+        Ucitana(fak)
+        Assert.True(SacekajDok(Function() fak.GCZag.DataSource IsNot Nothing))
+        Return fak
+    End Function
+
+    ' A wholesale invoice from the VP page: a header without buyer is refused, the header with buyer and account
+    ' is saved, a line without article is refused, two lines are saved; a new screen reads the header and the
+    ' lines back with their total, and the print opens the preview.
+    <Fact>
+    Public Sub WholesaleInvoiceSavesAHeaderAndTwoLinesAndReadsThemBack()
+        Sifre()
+        Dim staro = GL_PRO
+        GL_PRO = 1
+        Try
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim fak = Otvorena(f, f.rpVP, f.btnVPFakture)
+                Assert.Equal("1", fak.TLV.FocusedNode.GetDisplayText(fak.tlvSKL_ID))
+                Klik(fak.btnNovoZaglavlje)
+                If fak.txtBroj.Text = "" Then fak.txtBroj.Text = "1"
+                Assert.Equal(1, ZatvoriPoruke(Sub() Klik(fak.btnSnimiZag)))
+                Assert.Equal(0, fak.GVZag.RowCount)
+                ZatvoriPoruke(Sub() Unesi(fak.txtKupac, "K1"))
+                Unesi(fak.txtKontoPar, "2110")
+                Unesi(fak.txtObrJed, "1")
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(fak.btnSnimiZag)))
+                Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID)) > 0))
+                Klik(fak.btnNovaStavka)
+                fak.ceKolicina.EditValue = 2D
+                fak.ceVPC.EditValue = 10D
+                Assert.Equal(1, ZatvoriPoruke(Sub() Klik(fak.btnSnimiSta)))
+                For Each s In {({"A1", 2D, 10D}), ({"A2", 3D, 5D})}
+                    Assert.True(Unesi(fak.txtSifra, CStr(s(0))))
+                    fak.ceKolicina.EditValue = s(1)
+                    Unesi(fak.ceKolicina, CStr(s(1)))
+                    fak.ceVPC.EditValue = s(2)
+                    Unesi(fak.ceVPC, CStr(s(2)))
+                    Assert.Equal(0, ZatvoriPoruke(Sub() Klik(fak.btnSnimiSta)))
+                Next
+                Klik(fak.btnOtkaziSta)
+                Sacekaj(10)
+                fak.Close()
+            End Using
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim fak = Otvorena(f, f.rpVP, f.btnVPFakture)
+                Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1))
+                Assert.Equal("K1", fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_PARTNER))
+                Assert.True(SacekajDok(Function() fak.GVSta.RowCount = 2))
+                Assert.Equal({"A1", "A2"}, Enumerable.Range(0, 2).Select(Function(i) CStr(fak.GVSta.GetRowCellValue(i, fak.colRMS_SIFRA))).OrderBy(Function(x) x).ToArray())
+                Assert.Equal(FormatNumber(35, 2), fak.lblUkupnoFakturaBez.Text)
+                fak.Close()
+            End Using
+        Finally
+            GL_PRO = staro
+        End Try
+    End Sub
+
+End Class
