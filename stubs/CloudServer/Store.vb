@@ -130,6 +130,17 @@ Public Class Store
                 Case "GKPrometSvega" : Return Promet(firma, CInt(ulaz("iVrsta")))
             End Select
         End If
+        ' A goods document's header (SaveZag's clZag) and line (SaveSta's clSta) are kept as rows of RMZag and RMSta;
+        ' the invoices' reads give back the headers of one kind (VD), the lines of one header (ZagID), one header or line (Niz).
+        If ulaz.ContainsKey("clZag") OrElse ulaz.ContainsKey("clSta") Then Return SnimiDokument(firma, op, If(ulaz.ContainsKey("clZag"), ulaz("clZag"), ulaz("clSta")), If(ulaz.ContainsKey("clZag"), "RMZag", "RMSta"))
+        Dim citanje As String() = Nothing
+        Select Case op.Name
+            Case "PopulateGridFaktZagByte" : citanje = {"RMZag", "RMZ_VD", "VD"}
+            Case "PopulateGridFaktSta" : citanje = {"RMSta", "RMZ_ID", "ZagID"}
+            Case "LoadZag" : If op.Contract = "ICloudRM" Then citanje = {"RMZag", "RMZ_ID", "Niz"}
+            Case "LoadSta" : If op.Contract = "ICloudRM" Then citanje = {"RMSta", "RMS_ID", "Niz"}
+        End Select
+        If citanje IsNot Nothing Then Return New Dictionary(Of String, Object) From {{"", Napravi(op.ReturnType, "Result", Dokumenti(firma, citanje(0), citanje(1), ulaz(citanje(2))), vrsta, Nothing)}, {"sMessage", ""}}
         ' The values sent (not the ByRef ones, which come back): scalars filter a read or a delete, and a save of scalars alone keeps them.
         Dim povratni = op.Params.Where(Function(p) p.IsByRef).Select(Function(p) p.Name).ToList()
         Dim skalari = ulaz.Where(Function(p) Not povratni.Contains(p.Key) AndAlso p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) < 0 AndAlso p.Value IsNot Nothing AndAlso (TypeOf p.Value Is String OrElse p.Value.GetType().IsPrimitive OrElse TypeOf p.Value Is Decimal OrElse TypeOf p.Value Is Guid)).ToList()
@@ -221,6 +232,40 @@ Public Class Store
             Next
         End SyncLock
         Return izlaz
+    End Function
+
+    ''' <summary>Keeps a document's header or line object as one row, its columns named as the grids read them (P01_RMZ_ID as RMZ_ID); a new one (id 0 or less) gets the next free id; the answer gives the old and the new id.</summary>
+    Private Function SnimiDokument(firma As String, op As Operacija, o As Object, porodica As String) As Dictionary(Of String, Object)
+        Dim svojstva = o.GetType().GetProperties().Where(Function(p) p.GetIndexParameters().Length = 0 AndAlso (p.PropertyType.IsPrimitive OrElse {GetType(String), GetType(Decimal), GetType(Date), GetType(Guid)}.Contains(p.PropertyType))).ToList()
+        Dim t As New DataTable("tbl" & porodica)
+        For Each p In svojstva
+            Dim ime = p.Name.Substring(p.Name.IndexOf("_"c) + 1)
+            If Not t.Columns.Contains(ime) Then t.Columns.Add(ime, p.PropertyType)
+        Next
+        Dim red = t.NewRow()
+        For Each p In svojstva
+            red(p.Name.Substring(p.Name.IndexOf("_"c) + 1)) = If(p.GetValue(o), DBNull.Value)
+        Next
+        t.Rows.Add(red)
+        Dim stari = t.Rows(0)(0), novi As Object
+        SyncLock _lock
+            Dim ds = Kept(firma, porodica, True)
+            Dim brojac = Math.Max(If(_brojaci.ContainsKey(firma & "|" & porodica), _brojaci(firma & "|" & porodica), 0), NajveciId(ds))
+            novi = Spoji(ds, t, brojac, New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase))
+            _brojaci(firma & "|" & porodica) = brojac
+        End SyncLock
+        Dim odgovor = Activator.CreateInstance(op.ReturnType)
+        op.ReturnType.GetField("newID").SetValue(odgovor, CInt(novi))
+        op.ReturnType.GetField("oldID").SetValue(odgovor, CInt(stari))
+        op.ReturnType.GetField("sOdgovor").SetValue(odgovor, "")
+        Return New Dictionary(Of String, Object) From {{"", odgovor}}
+    End Function
+
+    ''' <summary>The kept rows of a document family whose column kolona holds the value sent.</summary>
+    Private Function Dokumenti(firma As String, porodica As String, kolona As String, vrijednost As Object) As DataSet
+        SyncLock _lock
+            Return NapraviPogled(Kept(firma, porodica, False), porodica, New List(Of KeyValuePair(Of String, Object)) From {New KeyValuePair(Of String, Object)(kolona, vrijednost)}, Nothing)
+        End SyncLock
     End Function
 
     ''' <summary>The ledger's orders: one row per order type, number and year of the kept lines (columns VN ... with the given prefix), with their key LokalniID (type-number-year).</summary>
