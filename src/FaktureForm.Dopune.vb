@@ -774,4 +774,62 @@ Partial Public Class FaktureForm
     End Sub
 #End Region
 
+#Region "Događaji bez rukovaoca (issue 16)"
+    ''' <summary>A complaint invoice shows the RF field (the document it complains of), which the designer hides, as FUFaktureForm shows its RF.</summary>
+    Private Sub ComboVrstaFakture_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboVrstaFakture.SelectedIndexChanged
+        lblRF.Visible = (ComboVrstaFakture.SelectedIndex = VrsteFaktureIndex.ReklamiranaFaktura)
+        txtRF.Visible = lblRF.Visible
+    End Sub
+
+    ''' <summary>The price check of the focused invoice's lines, as the other goods documents open it.</summary>
+    Private Sub KontrolaCijenaIzvjestaj()
+        If GVSta.RowCount = 0 Then Exit Sub
+        If GVZag.FocusedRowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle Or GVZag.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle Then Exit Sub
+        Dim myForm As New RMKontrolaCijenaForm(vrstaDokumenta) With {.MdiParent = Me.MdiParent, .zagID = CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID))}
+        myForm.Show()
+    End Sub
+
+    Private Sub btnKontrolaCijena_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnKontrolaCijena.ItemClick
+        KontrolaCijenaIzvjestaj()
+    End Sub
+
+    Private Sub cm_KontrolaCijena_Click(sender As Object, e As EventArgs) Handles cm_KontrolaCijena.Click
+        KontrolaCijenaIzvjestaj()
+    End Sub
+
+    ''' <summary>The automatic invoices' overview, as the main window opens it (online only).</summary>
+    Private Sub cm_autoFakture_Click(sender As Object, e As EventArgs) Handles cm_autoFakture.Click
+        If gOnlineOffLine = 1 Then
+            Dim oTemp As New AutoFakturePregledForm
+            oTemp.MdiParent = Me.MdiParent
+            oTemp.Show()
+        Else
+            OpcijaNijeDostupnaUOffLine()
+        End If
+    End Sub
+
+    ''' <summary>A global discount on the focused invoice, as FaktureSchedule gives it; its lines reload after.</summary>
+    Private Sub cm_GlobPopust_Click(sender As Object, e As EventArgs) Handles cm_GlobPopust.Click
+        Dim myZaglID As Integer = NullToNula(GVZag.GetFocusedRowCellValue(colRMZ_ID))
+        If myZaglID > 0 Then
+            Dim cForm As New FaktureGlobaliPopustForm With {.myZagID = myZaglID, .MyCallBack = Sub() PopulateGridStavke(CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID))), .Owner = Me}
+            cForm.Show()
+        End If
+    End Sub
+
+    ''' <summary>Splits the checked lines of the focused invoice into a new invoice (FaktureSplitForm), which is then added to the list.</summary>
+    Private Sub cm_Split_Click(sender As Object, e As EventArgs) Handles cm_Split.Click
+        If GVZag.FocusedRowHandle < 0 OrElse GVSta.RowCount = 0 Then Exit Sub
+        Using f As New FaktureSplitForm With {.MyZagID = CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID)), .MyStaDT = CType(GCSta.DataSource, DataTable),
+                                              .MyCallBack = Sub(ID As String, isNoviDok As Boolean) PopulateCallBack(CInt(ID))}
+            f.ShowDialog(Me)
+        End Using
+    End Sub
+
+    ''' <summary>The labels of the listed invoices, as the list's context menu prints them (cm_LabelaDOC).</summary>
+    Private Sub btnPrintLabele_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPrintLabele.ItemClick
+        cm_LabelaDOC_Click(sender, EventArgs.Empty)
+    End Sub
+#End Region
+
 End Class

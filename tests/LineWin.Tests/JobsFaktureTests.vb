@@ -44,6 +44,9 @@ Public Class JobsFaktureTests
         pisi("SkladUserRights", "tblSkladUserRights", {"SUR_ID", "SUR_USERID", "SUR_SKLADISTE", "SUR_VRSTAPRAVA"},
              {New Object() {1, GetUser.UserID, 1, 4}, New Object() {2, GetUser.UserID, 2, 4}, New Object() {3, GetUser.UserID, 3, 4}})
         pisi("ObrJed", "tblObrJed", {"OJ_ID", "OJ_NAZIV", "OJ_Aktivno"}, {New Object() {"1", "Centrala", 1}})
+        ' The articles' prices in the warehouses, which the calculations leave there.
+        pisi("SkladCijene_Stream", "tblSkladCijene", {"SKC_SKLADISTE", "SKC_SIFRA", "SKC_NC", "SKC_CIJENABEZ", "SKC_CIJENASA"},
+             {New Object() {1, "A1", "8", "10", "11.70"}, New Object() {1, "A2", "4", "5", "5.85"}, New Object() {2, "A1", "8", "10", "11.70"}, New Object() {3, "A1", "8", "10", "11.70"}})
         pisi("Tarife", "tblTarife", {"TAR_BROJ", "TAR_NAZIV", "TAR_POSTO", "TAR_Aktivno"}, {New Object() {"E", "PDV 17%", 17, 1}})
         pisi("MojaFirma", "tblMojaFirma", {"FirmaIme", "DomVal", "RTF", "FakturaText", "PredracunText"}, {New Object() {"Demo d.o.o.", "BAM", "", "0", "0"}})
         Return folder
@@ -54,6 +57,7 @@ Public Class JobsFaktureTests
         OsvjeziMojaFirma(gFirmaGUID)
         classSklad.QueueSklad(1)
         classSklad.QueueSkladUserRights(1)
+        classCjenovnik.QueueSkladCijene_Stream(1)
         classObrJed.QueueObrJed(1)
         classDrzaveKantoniOpcine.QueueDrzave(1)
         classDrzaveKantoniOpcine.QueueKantoni(1)
