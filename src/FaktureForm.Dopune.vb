@@ -830,6 +830,49 @@ Partial Public Class FaktureForm
     Private Sub btnPrintLabele_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPrintLabele.ItemClick
         cm_LabelaDOC_Click(sender, EventArgs.Empty)
     End Sub
+
+    ''' <summary>The price-change record of the invoices (ZPC) on the focused invoice's day in its warehouse: the levelling report without a levelling (ZagID -1).</summary>
+    Private Sub btnPrintZPC_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPrintZPC.ItemClick
+        If GVZag.FocusedRowHandle < 0 Then Exit Sub
+        Dim report As New RMNivelacijaReport(-1, CStr(GVZag.GetFocusedRowCellValue(colRMZ_DOK)), CDate(GVZag.GetFocusedRowCellValue(colRMZ_DATDOK)), _Konto, "")
+        Dim tool As New DevExpress.XtraReports.UI.ReportPrintTool(report)
+        tool.ShowRibbonPreview()
+    End Sub
+
+    ''' <summary>Lines of the focused invoice from the warehouse's inventory differences on its day (FaktureInvRazlike); the lines reload after.</summary>
+    Private Sub btnStavkeInvRazlike_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnStavkeInvRazlike.ItemClick
+        If GVZag.FocusedRowHandle < 0 Then Exit Sub
+        Dim zaZag As Integer = CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID))
+        Using f As New FaktureInvRazlike With {.ZagID = zaZag, .SkladID = _Konto, .VS = CShort(VrstaSkladista), .VD = CShort(vrstaDokumenta),
+                                               .NaDan = CDate(GVZag.GetFocusedRowCellValue(colRMZ_DATDOK)), .myCallBack = Sub() PopulateGridStavke(zaZag)}
+            f.ShowDialog(Me)
+        End Using
+    End Sub
+
+    ''' <summary>A return of goods: the service sets the focused invoice's prices to those of the partner's earlier invoices (Fakture_PovratRobe_OsvjeziPredhodneCijene); the lines reload after.</summary>
+    Private Sub cm_PovratRobe_Click(sender As Object, e As EventArgs) Handles cm_PovratRobe.Click
+        If GVZag.FocusedRowHandle < 0 Then Exit Sub
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
+            OpcijaNijeDostupnaUOffLine()
+            Exit Sub
+        End If
+        Dim zaZag As Integer = CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID))
+        Dim sMessage As String = String.Empty
+        Dim client As New CloudRM.CloudRMClient
+        client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        client.ClientCredentials.UserName.Password = gAutoLoginPassword
+        client.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRM"))
+        Try
+            sMessage = client.Fakture_PovratRobe_OsvjeziPredhodneCijene(gFirmaGUID, zaZag, NullToPrazno(GVZag.GetFocusedRowCellValue(colRMZ_PARTNER)), CShort(vrstaDokumenta))
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage(Me.Name & "-PovratRobe", ex.ToString)
+            Exit Sub
+        End Try
+        If Not String.IsNullOrEmpty(sMessage) Then WarningMessage(sMessage)
+        PopulateGridStavke(zaZag)
+    End Sub
 #End Region
 
 End Class

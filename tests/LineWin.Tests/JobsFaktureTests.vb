@@ -45,8 +45,8 @@ Public Class JobsFaktureTests
              {New Object() {1, GetUser.UserID, 1, 4}, New Object() {2, GetUser.UserID, 2, 4}, New Object() {3, GetUser.UserID, 3, 4}})
         pisi("ObrJed", "tblObrJed", {"OJ_ID", "OJ_NAZIV", "OJ_Aktivno"}, {New Object() {"1", "Centrala", 1}})
         ' The articles' prices in the warehouses, which the calculations leave there.
-        pisi("SkladCijene_Stream", "tblSkladCijene", {"SKC_SKLADISTE", "SKC_SIFRA", "SKC_NC", "SKC_CIJENABEZ", "SKC_CIJENASA"},
-             {New Object() {1, "A1", "8", "10", "11.70"}, New Object() {1, "A2", "4", "5", "5.85"}, New Object() {2, "A1", "8", "10", "11.70"}, New Object() {3, "A1", "8", "10", "11.70"}})
+        pisi("SkladCijene_Stream", "tblSkladCijene", {"SKC_SKLADISTE", "SKC_SIFRA", "SKC_NC", "SKC_CIJENABEZ", "SKC_CIJENASA", "SKC_AKTIVNO"},
+             {New Object() {1, "A1", "8", "10", "11.70", "true"}, New Object() {1, "A2", "4", "5", "5.85", "true"}, New Object() {2, "A1", "8", "10", "11.70", "true"}, New Object() {3, "A1", "8", "10", "11.70", "true"}})
         pisi("Tarife", "tblTarife", {"TAR_BROJ", "TAR_NAZIV", "TAR_POSTO", "TAR_Aktivno"}, {New Object() {"E", "PDV 17%", 17, 1}})
         pisi("MojaFirma", "tblMojaFirma", {"FirmaIme", "DomVal", "RTF", "FakturaText", "PredracunText"}, {New Object() {"Demo d.o.o.", "BAM", "", "0", "0"}})
         Return folder
