@@ -873,6 +873,47 @@ Partial Public Class FaktureForm
         If Not String.IsNullOrEmpty(sMessage) Then WarningMessage(sMessage)
         PopulateGridStavke(zaZag)
     End Sub
+
+    ''' <summary>
+    ''' The focused invoice's lines to Excel (ExportToExcelForm, as the KIF export), each under the key the button
+    ''' names (the code, the entered barcode or the replacement code; with the name for kljuc "SIFRANAZIV"), with
+    ''' its quantity and price, the columns the Excel import of the goods documents reads back.
+    ''' </summary>
+    Private Sub ExportStavkiUExcel(ByVal kljuc As String, ByVal kolona As DevExpress.XtraGrid.Columns.GridColumn)
+        If GVSta.RowCount = 0 Then Exit Sub
+        Dim dt As New DataTable("Stavke")
+        dt.Columns.Add(If(kljuc = "SIFRANAZIV", "SIFRA", kljuc), GetType(System.String))
+        If kljuc = "SIFRANAZIV" Then dt.Columns.Add("NAZIV", GetType(System.String))
+        dt.Columns.Add("KOLICINA", GetType(System.Decimal))
+        dt.Columns.Add("CIJENA", GetType(System.Decimal))
+        For i As Integer = 0 To GVSta.RowCount - 1
+            Dim dtRow As DataRow = dt.NewRow
+            dtRow.Item(0) = NullToPrazno(GVSta.GetRowCellValue(i, kolona))
+            If kljuc = "SIFRANAZIV" Then dtRow.Item("NAZIV") = NullToPrazno(GVSta.GetRowCellValue(i, colART_NAZIV))
+            dtRow.Item("KOLICINA") = NullToNula(GVSta.GetRowCellValue(i, colRMS_IZLAZ))
+            dtRow.Item("CIJENA") = NullToNula(GVSta.GetRowCellValue(i, colRMS_VPC))
+            dt.Rows.Add(dtRow)
+        Next
+        dt.AcceptChanges()
+        Dim myShowExportDialog = New ExportToExcelForm With {.myFileName = "Export_Stavke_" & NullToPrazno(GVZag.GetFocusedRowCellValue(colRMZ_DOK)).Replace("/", "_"), .inDT = dt}
+        myShowExportDialog.Show()
+    End Sub
+
+    Private Sub btnExportExcelSifra_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnExportExcelSifra.ItemClick
+        ExportStavkiUExcel("SIFRA", colRMS_SIFRA)
+    End Sub
+
+    Private Sub btnExportExcelSifraNaziv_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnExportExcelSifraNaziv.ItemClick
+        ExportStavkiUExcel("SIFRANAZIV", colRMS_SIFRA)
+    End Sub
+
+    Private Sub btnExportExcelBarCode_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnExportExcelBarCode.ItemClick
+        ExportStavkiUExcel("BARKOD", colRMS_UNESENIBARKOD)
+    End Sub
+
+    Private Sub btnExportExcelZamjenska_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnExportExcelZamjenska.ItemClick
+        ExportStavkiUExcel("ZAMJENSKA", colART_ZAMJENSKI)
+    End Sub
 #End Region
 
 End Class

@@ -144,7 +144,7 @@ Partial Class FaktureForm
     Private myArtikalStruktura As modConstants.ArtikalStruktura
     Private dtNP As DataTable
 
-    Private dtTenderi As DataTable
+    Private dtTenderi As New DataTable
 
     Private myZadnjaSifra As String
     Private myZadnjiNaziv As String
