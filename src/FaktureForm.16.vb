@@ -328,6 +328,7 @@ Partial Public Class FaktureForm
     ' A new line always reloads article settings. An edited line passes True only when the code
     ' changed.
     If txt.EditValue <> String.Empty Then
+      PrikaziInfoArtikla(txt.EditValue)
       If isNew Then
         PostaviStvariZaArtikal(txt.EditValue, True)
       Else

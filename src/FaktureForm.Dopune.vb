@@ -914,6 +914,36 @@ Partial Public Class FaktureForm
     Private Sub btnExportExcelZamjenska_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnExportExcelZamjenska.ItemClick
         ExportStavkiUExcel("ZAMJENSKA", colART_ZAMJENSKI)
     End Sub
+
+    ''' <summary>Another view of the article's info (comboInfoArtikla) reloads it, as on KalkulacijeForm.</summary>
+    Private Sub comboInfoArtikla_SelectedIndexChanged(sender As Object, e As EventArgs) Handles comboInfoArtikla.SelectedIndexChanged
+        If Not isLoading Then PrikaziInfoArtikla(txtSifra.Text)
+    End Sub
+
+    ''' <summary>
+    ''' The article's last purchase in the warehouse (for the invoice's partner) and its stock, loaded on a thread
+    ''' (classRMSta, as KalkulacijeForm loads them); they come back through PrikaziInfoZadnjaNabavaArtiklaCallBack2.
+    ''' </summary>
+    Private Sub PrikaziInfoArtikla(ByVal zaSifru As String)
+        If String.IsNullOrEmpty(zaSifru) Then Return
+        If gOnlineOffLine <> 1 Then
+            memoInfoArtikla.Text = "..:: OFFLINE ::.."
+            Return
+        End If
+        Dim clRMSta As New classRMSta(Me, "ZadnjaNabava", Name)
+        Dim iTip As Integer = comboInfoArtikla.SelectedIndex
+        Dim partner As String = NullToPrazno(GVZag.GetFocusedRowCellValue(colRMZ_PARTNER))
+        artikalInfoThread = New Threading.Thread(Sub() clRMSta.PrikaziInfoZadnjaNabavaArtiklaBezReportera(iTip, zaSifru, _Konto, partner))
+        artikalInfoThread.IsBackground = True
+        artikalInfoThread.Name = "ZadnjaNabava"
+        artikalInfoThread.Start()
+    End Sub
+
+    ''' <summary>The article's info text and its stock in the warehouse (lblSkladRaspolozivo, which the line's save checks the quantity against). Public: classRMSta calls it by name.</summary>
+    Public Sub PrikaziInfoZadnjaNabavaArtiklaCallBack2(msg As String, MinMarza As Decimal, Stanje As Decimal)
+        memoInfoArtikla.Text = msg
+        lblSkladRaspolozivo.Text = FormatNumber(Stanje, gK)
+    End Sub
 #End Region
 
 End Class

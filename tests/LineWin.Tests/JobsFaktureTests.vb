@@ -138,6 +138,8 @@ Public Class JobsFaktureTests
                 Assert.Equal(1, ZatvoriPoruke(Sub() Klik(fak.btnSnimiSta)))
                 For Each s In {({"A1", 2D, 10D}), ({"A2", 3D, 5D})}
                     Assert.True(Unesi(fak.txtSifra, CStr(s(0))))
+                    ' The article's stock comes from the server (none kept here: the user's right lets the sale pass).
+                    Assert.True(SacekajDok(Function() IsNumeric(fak.lblSkladRaspolozivo.Text)))
                     fak.ceKolicina.EditValue = s(1)
                     Unesi(fak.ceKolicina, CStr(s(1)))
                     fak.ceVPC.EditValue = s(2)
