@@ -147,6 +147,11 @@ Public Class Store
         Dim filteri = skalari.Where(Function(p) Not TypeOf p.Value Is Boolean AndAlso Not {"", "-1", "0"}.Contains(Convert.ToString(p.Value))).ToList()
         ' A delete or a read of one record (Load, Get ...) takes an id that names no column as the key (first column).
         Dim poKljucu = vrsta = VrstaOperacije.Brisanje OrElse {"Load", "Get", "Ucitaj", "Vrati", "Daj"}.Any(Function(g) op.Name.IndexOf(g, StringComparison.OrdinalIgnoreCase) >= 0)
+        ' The print's check of an invoice (KontrolaPrinta): how many lines the server keeps for the header ID.
+        If op.Name = "KontrolaPrinta" Then
+            Dim stavke = Dokumenti(firma, "RMSta", "RMZ_ID", ulaz("ID"))
+            Return New Dictionary(Of String, Object) From {{"", Napravi(op.ReturnType, "Result", stavke, vrsta, Nothing)}, {"Stavke", Napravi(GetType(Decimal), "Stavke", stavke, vrsta, Nothing)}}
+        End If
         Dim izlaz As New Dictionary(Of String, Object)
         SyncLock _lock
             Dim id As Object = Nothing

@@ -103,6 +103,33 @@ Public Class JobsFaktureTests
         Return Not e.Cancel
     End Function
 
+    ''' <summary>Runs the call, answers each message box it opens (yes to a question, else closes it) and gives their texts.</summary>
+    Private Shared Function Tekstovi(ByVal poziv As Action) As List(Of String)
+        Dim lista As New List(Of String)
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim m = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal)
+                                   If m Is Nothing Then Exit Sub
+                                   lista.Add(String.Join(" | ", m.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) CStr(x.GetValue(m)))))
+                                   Dim da = Dugmad(m).FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes)
+                                   If da Is Nothing Then m.Close() Else da.PerformClick()
+                               End Sub
+            t.Start()
+            poziv()
+            t.Stop()
+        End Using
+        Return lista
+    End Function
+
+    Private Shared Iterator Function Dugmad(ByVal c As Control) As IEnumerable(Of Button)
+        For Each d As Control In c.Controls
+            If TypeOf d Is Button Then Yield CType(d, Button)
+            For Each b In Dugmad(d)
+                Yield b
+            Next
+        Next
+    End Function
+
     Private Shared Function Otvorena(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As FaktureForm
         Dim fak = Otvori(Of FaktureForm)(f, strana, komanda)
         Ucitana(fak)
@@ -111,8 +138,9 @@ Public Class JobsFaktureTests
     End Function
 
     ' A wholesale invoice from the VP page: a header without buyer is refused, the header with buyer and account
-    ' is saved, a line without article is refused, two lines are saved; a new screen reads the header and the
-    ' lines back with their total, and the print opens the preview.
+    ' is saved, a line without article is refused, two lines are saved (the warehouse has no stock of them, so the
+    ' screen asks whether to sell over the stock: yes); a new screen reads the header and the lines back with their
+    ' amounts, and the print opens the invoice's print window.
     <Fact>
     Public Sub WholesaleInvoiceSavesAHeaderAndTwoLinesAndReadsThemBack()
         Sifre()
@@ -124,7 +152,7 @@ Public Class JobsFaktureTests
                 Dim fak = Otvorena(f, f.rpVP, f.btnVPFakture)
                 Assert.Equal("1", fak.TLV.FocusedNode.GetDisplayText(fak.tlvSKL_ID))
                 Klik(fak.btnNovoZaglavlje)
-                If fak.txtBroj.Text = "" Then fak.txtBroj.Text = "1"
+                fak.txtBroj.Text = "1"
                 Assert.Equal(1, ZatvoriPoruke(Sub() Klik(fak.btnSnimiZag)))
                 Assert.Equal(0, fak.GVZag.RowCount)
                 ZatvoriPoruke(Sub() Unesi(fak.txtKupac, "K1"))
@@ -132,20 +160,23 @@ Public Class JobsFaktureTests
                 Unesi(fak.txtObrJed, "1")
                 Assert.Equal(0, ZatvoriPoruke(Sub() Klik(fak.btnSnimiZag)))
                 Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID)) > 0))
+                Dim id = CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID))
                 Klik(fak.btnNovaStavka)
                 fak.ceKolicina.EditValue = 2D
                 fak.ceVPC.EditValue = 10D
                 Assert.Equal(1, ZatvoriPoruke(Sub() Klik(fak.btnSnimiSta)))
                 For Each s In {({"A1", 2D, 10D}), ({"A2", 3D, 5D})}
                     Assert.True(Unesi(fak.txtSifra, CStr(s(0))))
-                    ' The article's stock comes from the server (none kept here: the user's right lets the sale pass).
+                    ' The article's stock comes from the server (none here).
                     Assert.True(SacekajDok(Function() IsNumeric(fak.lblSkladRaspolozivo.Text)))
                     fak.ceKolicina.EditValue = s(1)
                     Unesi(fak.ceKolicina, CStr(s(1)))
                     fak.ceVPC.EditValue = s(2)
                     Unesi(fak.ceVPC, CStr(s(2)))
-                    Assert.Equal(0, ZatvoriPoruke(Sub() Klik(fak.btnSnimiSta)))
+                    Dim pitanja = Tekstovi(Sub() Klik(fak.btnSnimiSta))
+                    Assert.StartsWith(LR(1504, -1), Assert.Single(pitanja))
                 Next
+                Assert.Equal(FormatNumber(35, 2), fak.lblUkupnoFakturaBez.Text)
                 Klik(fak.btnOtkaziSta)
                 Sacekaj(10)
                 fak.Close()
@@ -155,10 +186,41 @@ Public Class JobsFaktureTests
                 Dim fak = Otvorena(f, f.rpVP, f.btnVPFakture)
                 Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1))
                 Assert.Equal("K1", fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_PARTNER))
+                Assert.Equal("1", fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_DOK))
                 Assert.True(SacekajDok(Function() fak.GVSta.RowCount = 2))
-                Assert.Equal({"A1", "A2"}, Enumerable.Range(0, 2).Select(Function(i) CStr(fak.GVSta.GetRowCellValue(i, fak.colRMS_SIFRA))).OrderBy(Function(x) x).ToArray())
-                Assert.Equal(FormatNumber(35, 2), fak.lblUkupnoFakturaBez.Text)
+                Dim stavke = Enumerable.Range(0, 2).OrderBy(Function(i) CStr(fak.GVSta.GetRowCellValue(i, fak.colRMS_SIFRA))).ToList()
+                Assert.Equal({"A1", "A2"}, stavke.Select(Function(i) CStr(fak.GVSta.GetRowCellValue(i, fak.colRMS_SIFRA))).ToArray())
+                Assert.Equal({2D, 3D}, stavke.Select(Function(i) CDec(fak.GVSta.GetRowCellValue(i, fak.colRMS_IZLAZ))).ToArray())
+                Assert.Equal(35D, stavke.Sum(Function(i) CDec(fak.GVSta.GetRowCellValue(i, fak.colRMS_IZLAZVPV))))
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(fak.btnPrint)))
+                Dim p = Application.OpenForms.OfType(Of FakturePrintForm)().Single()
+                Assert.Equal(id, p.myFazID)
+                p.Close()
                 fak.Close()
+            End Using
+        Finally
+            GL_PRO = staro
+        End Try
+    End Sub
+
+    ' The other pages' items open the same screen with another kind: each shows the warehouses of its page (wholesale
+    ' 1, retail 2, production 3) and is titled as invoices or pro-formas.
+    <Fact>
+    Public Sub EachPagesInvoiceItemOpensItsKindOnItsPagesWarehouse()
+        Sifre()
+        Dim staro = GL_PRO
+        GL_PRO = 1
+        Try
+            Using f As New MainForm
+                Dim h = f.Handle
+                For Each par In {Tuple.Create(CObj(f.rpVP), CObj(f.btnVPPredracuni), "1", LR(76, -1)), Tuple.Create(CObj(f.rpMP), CObj(f.btnMPFakture), "2", LR(75, -1)),
+                                 Tuple.Create(CObj(f.rpMP), CObj(f.btnMPPredracuni), "2", LR(76, -1)), Tuple.Create(CObj(f.rpPRO), CObj(f.btnPROFakture), "3", LR(75, -1)),
+                                 Tuple.Create(CObj(f.rpPRO), CObj(f.btnPROPredracuni), "3", LR(76, -1))}
+                    Dim fak = Otvorena(f, par.Item1, par.Item2)
+                    Assert.Equal(par.Item3, fak.TLV.FocusedNode.GetDisplayText(fak.tlvSKL_ID))
+                    Assert.Equal(par.Item4, fak.Text)
+                    fak.Close()
+                Next
             End Using
         Finally
             GL_PRO = staro
