@@ -512,9 +512,10 @@ Partial Public Class FaktureForm
     ''' <summary>Empties the line editors that LoadStavku fills.</summary>
     Private Sub ClearStavke()
         txtSifra.EditValue = String.Empty
-        For Each t As Control In New Control() {lbnNaziv, lbnKataloski, lbnPakovanje, lbnGrupa, lbnLokacija, lblRMS_ID}
+        For Each t As Control In New Control() {lbnNaziv, lbnKataloski, lbnPakovanje, lbnGrupa, lbnLokacija}
             t.Text = String.Empty
         Next
+        lblRMS_ID.Text = "0"
         For Each c As Object In New Object() {ceKolicina, ceNC, ceMarza, ceMarzaPos, ceVPC, ceMPC, ceVPCPopust, ceMPCPopust,
                                                ceMarzaPosPopust, cePopustPos, cePopust, ceIznos, ceIznosBez, txtPorez, cePOSUdioZavoda}
             c.EditValue = 0D
@@ -877,20 +878,20 @@ Partial Public Class FaktureForm
     ''' <summary>
     ''' The focused invoice's lines to Excel (ExportToExcelForm, as the KIF export), each under the key the button
     ''' names (the code, the entered barcode or the replacement code; with the name for kljuc "SIFRANAZIV"), with
-    ''' its quantity and price, the columns the Excel import of the goods documents reads back.
+    ''' its quantity and price, as the contracts' lines are exported (ExportToExcelForm's UgovoriDobavljaci).
     ''' </summary>
     Private Sub ExportStavkiUExcel(ByVal kljuc As String, ByVal kolona As DevExpress.XtraGrid.Columns.GridColumn)
         If GVSta.RowCount = 0 Then Exit Sub
         Dim dt As New DataTable("Stavke")
-        dt.Columns.Add(If(kljuc = "SIFRANAZIV", "SIFRA", kljuc), GetType(System.String))
+        dt.Columns.Add(If(kljuc = "SIFRANAZIV", "ŠIFRA", kljuc), GetType(System.String))
         If kljuc = "SIFRANAZIV" Then dt.Columns.Add("NAZIV", GetType(System.String))
-        dt.Columns.Add("KOLICINA", GetType(System.Decimal))
+        dt.Columns.Add("KOLIČINA", GetType(System.Decimal))
         dt.Columns.Add("CIJENA", GetType(System.Decimal))
         For i As Integer = 0 To GVSta.RowCount - 1
             Dim dtRow As DataRow = dt.NewRow
             dtRow.Item(0) = NullToPrazno(GVSta.GetRowCellValue(i, kolona))
             If kljuc = "SIFRANAZIV" Then dtRow.Item("NAZIV") = NullToPrazno(GVSta.GetRowCellValue(i, colART_NAZIV))
-            dtRow.Item("KOLICINA") = NullToNula(GVSta.GetRowCellValue(i, colRMS_IZLAZ))
+            dtRow.Item("KOLIČINA") = NullToNula(GVSta.GetRowCellValue(i, colRMS_IZLAZ))
             dtRow.Item("CIJENA") = NullToNula(GVSta.GetRowCellValue(i, colRMS_VPC))
             dt.Rows.Add(dtRow)
         Next
@@ -900,7 +901,7 @@ Partial Public Class FaktureForm
     End Sub
 
     Private Sub btnExportExcelSifra_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnExportExcelSifra.ItemClick
-        ExportStavkiUExcel("SIFRA", colRMS_SIFRA)
+        ExportStavkiUExcel("ŠIFRA", colRMS_SIFRA)
     End Sub
 
     Private Sub btnExportExcelSifraNaziv_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnExportExcelSifraNaziv.ItemClick

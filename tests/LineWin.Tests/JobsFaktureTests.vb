@@ -111,7 +111,7 @@ Public Class JobsFaktureTests
                                    Dim m = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal)
                                    If m Is Nothing Then Exit Sub
                                    lista.Add(String.Join(" | ", m.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) CStr(x.GetValue(m)))))
-                                   Dim da = Dugmad(m).FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes)
+                                   Dim da = Dugmad(m).FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes OrElse b.Text.Replace("&", "") = "Yes")
                                    If da Is Nothing Then m.Close() Else da.PerformClick()
                                End Sub
             t.Start()
@@ -146,6 +146,7 @@ Public Class JobsFaktureTests
         Sifre()
         Dim staro = GL_PRO
         GL_PRO = 1
+        Dim id As Integer
         Try
             Using f As New MainForm
                 Dim h = f.Handle
@@ -160,7 +161,7 @@ Public Class JobsFaktureTests
                 Unesi(fak.txtObrJed, "1")
                 Assert.Equal(0, ZatvoriPoruke(Sub() Klik(fak.btnSnimiZag)))
                 Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID)) > 0))
-                Dim id = CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID))
+                id = CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID))
                 Klik(fak.btnNovaStavka)
                 fak.ceKolicina.EditValue = 2D
                 fak.ceVPC.EditValue = 10D
@@ -177,6 +178,8 @@ Public Class JobsFaktureTests
                     Assert.StartsWith(LR(1504, -1), Assert.Single(pitanja))
                 Next
                 Assert.Equal(FormatNumber(35, 2), fak.lblUkupnoFakturaBez.Text)
+                ' The lines get the server's ids.
+                Assert.True(SacekajDok(Function() fak.GVSta.RowCount = 2 AndAlso Enumerable.Range(0, 2).All(Function(i) CInt(fak.GVSta.GetRowCellValue(i, fak.colRMS_ID)) > 0)))
                 Klik(fak.btnOtkaziSta)
                 Sacekaj(10)
                 fak.Close()
@@ -192,6 +195,11 @@ Public Class JobsFaktureTests
                 Assert.Equal({"A1", "A2"}, stavke.Select(Function(i) CStr(fak.GVSta.GetRowCellValue(i, fak.colRMS_SIFRA))).ToArray())
                 Assert.Equal({2D, 3D}, stavke.Select(Function(i) CDec(fak.GVSta.GetRowCellValue(i, fak.colRMS_IZLAZ))).ToArray())
                 Assert.Equal(35D, stavke.Sum(Function(i) CDec(fak.GVSta.GetRowCellValue(i, fak.colRMS_IZLAZVPV))))
+                ' The lines exported to Excel by their codes (the export menu's item).
+                GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(fak.btnExportExcelSifra, New Object() {Nothing})
+                Dim x = Application.OpenForms.OfType(Of ExportToExcelForm)().Single()
+                Assert.Equal({"A1|2", "A2|3"}, x.inDT.Rows.Cast(Of DataRow)().Select(Function(r) r("ŠIFRA") & "|" & CDec(r("KOLIČINA"))).OrderBy(Function(t) t).ToArray())
+                x.Close()
                 Assert.Equal(0, ZatvoriPoruke(Sub() Klik(fak.btnPrint)))
                 Dim p = Application.OpenForms.OfType(Of FakturePrintForm)().Single()
                 Assert.Equal(id, p.myFazID)
