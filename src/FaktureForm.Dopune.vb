@@ -586,6 +586,8 @@ Partial Public Class FaktureForm
     Private Sub NovaStavka(ByVal pritisnutoJeDugme As Boolean)
         If Not MozeUnosStavke(btnNovaStavka, pritisnutoJeDugme) Then Exit Sub
         zagid = GVZag.GetFocusedRowCellValue(colRMZ_ID)
+        ' The new line's object first: clearing the editors recalculates into clSta, and the one before may still be on its way to the server.
+        clSta = New classRMSta
         ClearStavke()
         If pritisnutoJeDugme Then
             GVSta.ClearColumnsFilter()
@@ -593,7 +595,6 @@ Partial Public Class FaktureForm
             myFasRowIndex = 0
         End If
         isNew = True
-        clSta = New classRMSta
         staid = NewInt()
         txtSifra.Focus()
     End Sub

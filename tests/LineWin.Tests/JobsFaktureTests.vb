@@ -132,6 +132,8 @@ Public Class JobsFaktureTests
 
     Private Shared Function Otvorena(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As FaktureForm
         Dim fak = Otvori(Of FaktureForm)(f, strana, komanda)
+        ' Its window, as a shown main window makes it (the service answers come back to it through Invoke).
+        Dim h = fak.Handle
         Ucitana(fak)
         Assert.True(SacekajDok(Function() fak.GCZag.DataSource IsNot Nothing))
         Return fak
@@ -166,6 +168,7 @@ Public Class JobsFaktureTests
                 fak.ceKolicina.EditValue = 2D
                 fak.ceVPC.EditValue = 10D
                 Assert.Equal(1, ZatvoriPoruke(Sub() Klik(fak.btnSnimiSta)))
+                Dim ukupno As New List(Of String)
                 For Each s In {({"A1", 2D, 10D}), ({"A2", 3D, 5D})}
                     Assert.True(Unesi(fak.txtSifra, CStr(s(0))))
                     ' The article's stock comes from the server (none here).
@@ -174,15 +177,17 @@ Public Class JobsFaktureTests
                     Unesi(fak.ceKolicina, CStr(s(1)))
                     fak.ceVPC.EditValue = s(2)
                     Unesi(fak.ceVPC, CStr(s(2)))
+                    ukupno.Add(fak.lblUkupnoFakturaBez.Text)
                     Dim pitanja = Tekstovi(Sub() Klik(fak.btnSnimiSta))
                     Assert.StartsWith(LR(1504, -1), Assert.Single(pitanja))
                 Next
-                Assert.Equal(FormatNumber(35, 2), fak.lblUkupnoFakturaBez.Text)
+                ' The running total without tax while each line was in the editors: the lines saved before and the one entered.
+                Assert.Equal({FormatNumber(20, 2), FormatNumber(35, 2)}, ukupno.ToArray())
                 ' The lines get the server's ids.
                 Assert.True(SacekajDok(Function() fak.GVSta.RowCount = 2 AndAlso Enumerable.Range(0, 2).All(Function(i) CInt(fak.GVSta.GetRowCellValue(i, fak.colRMS_ID)) > 0)))
                 Klik(fak.btnOtkaziSta)
                 Sacekaj(10)
-                fak.Close()
+                ZatvoriPoruke(Sub() fak.Close())
             End Using
             Using f As New MainForm
                 Dim h = f.Handle
@@ -204,7 +209,7 @@ Public Class JobsFaktureTests
                 Dim p = Application.OpenForms.OfType(Of FakturePrintForm)().Single()
                 Assert.Equal(id, p.myFazID)
                 p.Close()
-                fak.Close()
+                ZatvoriPoruke(Sub() fak.Close())
             End Using
         Finally
             GL_PRO = staro
@@ -227,7 +232,7 @@ Public Class JobsFaktureTests
                     Dim fak = Otvorena(f, par.Item1, par.Item2)
                     Assert.Equal(par.Item3, fak.TLV.FocusedNode.GetDisplayText(fak.tlvSKL_ID))
                     Assert.Equal(par.Item4, fak.Text)
-                    fak.Close()
+                    ZatvoriPoruke(Sub() fak.Close())
                 Next
             End Using
         Finally
