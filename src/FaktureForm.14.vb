@@ -18,6 +18,7 @@ Partial Public Class FaktureForm
             GVSta.SelectRow(0)
             GVSta.FocusedRowHandle = 0
         End If
+        ButtonsEnabled("PopulateGridStaPrekoKlaseCallBack")
         SetHourGlass(False)
         ' Cleared only after binding and selection, so handlers that check isLoading skip those
         ' changes.
