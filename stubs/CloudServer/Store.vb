@@ -152,6 +152,22 @@ Public Class Store
             Dim stavke = Dokumenti(firma, "RMSta", "RMZ_ID", ulaz("ID"))
             Return New Dictionary(Of String, Object) From {{"", Napravi(op.ReturnType, "Result", stavke, vrsta, Nothing)}, {"Stavke", Napravi(GetType(Decimal), "Stavke", stavke, vrsta, Nothing)}}
         End If
+        ' A new invoice's number (DajMiNoviBrojFakture): one more than the largest kept for the warehouse, kind and year,
+        ' in six digits as the program's own offline answer ("000001").
+        If op.Name = "DajMiNoviBrojFakture" Then
+            Dim broj As Integer = 0
+            SyncLock _lock
+                Dim ds = Kept(firma, "RMZag", False)
+                If ds IsNot Nothing AndAlso ds.Tables.Count > 0 Then
+                    For Each r As DataRow In ds.Tables(0).Rows
+                        Dim n As Integer
+                        If Convert.ToString(r("RMZ_SKLADISTE")) = Convert.ToString(ulaz("skladiste")) AndAlso Convert.ToString(r("RMZ_VD")) = Convert.ToString(ulaz("vrstaDokumenta")) AndAlso
+                           Not IsDBNull(r("RMZ_DATDOK")) AndAlso CDate(r("RMZ_DATDOK")).Year = CInt(ulaz("godinaDokumenta")) AndAlso Integer.TryParse(Convert.ToString(r("RMZ_DOK")), n) Then broj = Math.Max(broj, n)
+                    Next
+                End If
+            End SyncLock
+            Return New Dictionary(Of String, Object) From {{"", (broj + 1).ToString("000000")}}
+        End If
         Dim izlaz As New Dictionary(Of String, Object)
         SyncLock _lock
             Dim id As Object = Nothing

@@ -139,7 +139,7 @@ Public Class JobsFaktureTests
         Return fak
     End Function
 
-    ' A wholesale invoice from the VP page: a header without buyer is refused, the header with buyer and account
+    ' A wholesale invoice from the VP page: the new invoice gets the first number, a header without buyer is refused, the header with buyer and account
     ' is saved, a line without article is refused, two lines are saved (the warehouse has no stock of them, so the
     ' screen asks whether to sell over the stock: yes); a new screen reads the header and the lines back with their
     ' amounts, and the print opens the invoice's print window.
@@ -155,10 +155,10 @@ Public Class JobsFaktureTests
                 Dim fak = Otvorena(f, f.rpVP, f.btnVPFakture)
                 Assert.Equal("1", fak.TLV.FocusedNode.GetDisplayText(fak.tlvSKL_ID))
                 Klik(fak.btnNovoZaglavlje)
-                fak.txtBroj.Text = "1"
+                Assert.Equal("000001", fak.txtBroj.Text)
                 Assert.Equal(1, ZatvoriPoruke(Sub() Klik(fak.btnSnimiZag)))
                 Assert.Equal(0, fak.GVZag.RowCount)
-                ZatvoriPoruke(Sub() Unesi(fak.txtKupac, "K1"))
+                Assert.Equal(1, ZatvoriPoruke(Sub() Unesi(fak.txtKupac, "K1")))
                 Unesi(fak.txtKontoPar, "2110")
                 Unesi(fak.txtObrJed, "1")
                 Assert.Equal(0, ZatvoriPoruke(Sub() Klik(fak.btnSnimiZag)))
@@ -194,7 +194,7 @@ Public Class JobsFaktureTests
                 Dim fak = Otvorena(f, f.rpVP, f.btnVPFakture)
                 Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1))
                 Assert.Equal("K1", fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_PARTNER))
-                Assert.Equal("1", fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_DOK))
+                Assert.Equal("000001", fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_DOK))
                 Assert.True(SacekajDok(Function() fak.GVSta.RowCount = 2))
                 Dim stavke = Enumerable.Range(0, 2).OrderBy(Function(i) CStr(fak.GVSta.GetRowCellValue(i, fak.colRMS_SIFRA))).ToList()
                 Assert.Equal({"A1", "A2"}, stavke.Select(Function(i) CStr(fak.GVSta.GetRowCellValue(i, fak.colRMS_SIFRA))).ToArray())
