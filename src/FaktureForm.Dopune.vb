@@ -779,8 +779,9 @@ Partial Public Class FaktureForm
 #Region "Događaji bez rukovaoca (issue 16)"
     ''' <summary>A complaint invoice shows the RF field (the document it complains of), which the designer hides, as FUFaktureForm shows its RF.</summary>
     Private Sub ComboVrstaFakture_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboVrstaFakture.SelectedIndexChanged
-        lblRF.Visible = (ComboVrstaFakture.SelectedIndex = VrsteFaktureIndex.ReklamiranaFaktura)
-        txtRF.Visible = lblRF.Visible
+        Dim reklamirana As Boolean = (ComboVrstaFakture.SelectedIndex = VrsteFaktureIndex.ReklamiranaFaktura)
+        lblRF.Visible = reklamirana
+        txtRF.Visible = reklamirana
     End Sub
 
     ''' <summary>The price check of the focused invoice's lines, as the other goods documents open it.</summary>
