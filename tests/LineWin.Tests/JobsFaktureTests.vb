@@ -240,4 +240,19 @@ Public Class JobsFaktureTests
         End Try
     End Sub
 
+    ' Events (issue 16): the invoice list's context menu item for the automatic invoices opens their overview as a
+    ' screen of the main window, as the main window's own item does.
+    <Fact>
+    Public Sub EventsAutomaticInvoicesMenuOpensTheirOverview()
+        Sifre()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim fak = Otvorena(f, f.rpVP, f.btnVPFakture)
+            fak.cm_autoFakture.PerformClick()
+            Dim a = f.MdiChildren.OfType(Of AutoFakturePregledForm)().Single()
+            a.Close()
+            ZatvoriPoruke(Sub() fak.Close())
+        End Using
+    End Sub
+
 End Class
