@@ -83,6 +83,7 @@ Partial Public Class FaktureForm
 		PopulateCboGodina()
 		PopulateTLV()
 		Resursi()
+		PopulateSvihComboBoxova()
 		' Without profit rights, cost and margin columns are hidden and also removed from the
 		' customization form, so the user cannot bring them back from the grid. The other branch
 		' only allows customization and leaves visibility to the saved layout.

@@ -75,11 +75,11 @@ Partial Class FaktureForm
     Private clAsync As classRMAsync
 
     ''' <summary>
-    ''' These arrays stay Nothing until assigned. Reading Length, indexing into them or looping with
-    ''' For Each throws NullReferenceException until then.
+    ''' The item-info kinds and delivery statuses fill their combos on Load (as FaktureSchedule declares them);
+    ''' nizVrstaFaktureReal stays Nothing until assigned.
     ''' </summary>
-    Private nizComboInfoFakt() As String
-    Private nizIsporukeStatus() As String
+    Private nizComboInfoFakt() As String = {LR(1142, -1), LR(1143, -1)}
+    Private nizIsporukeStatus() As String = {"0." & LR(1152, -1), "1." & LR(1153, -1), "2." & LR(1154, -1), "3." & LR(2343, -1), "4." & LR(1155, -1)}
     Private nizVrstaFaktureReal() As String
 
     ''' <summary>

@@ -200,6 +200,8 @@ Public Class JobsFaktureTests
                 Assert.Equal({"A1", "A2"}, stavke.Select(Function(i) CStr(fak.GVSta.GetRowCellValue(i, fak.colRMS_SIFRA))).ToArray())
                 Assert.Equal({2D, 3D}, stavke.Select(Function(i) CDec(fak.GVSta.GetRowCellValue(i, fak.colRMS_IZLAZ))).ToArray())
                 Assert.Equal(35D, stavke.Sum(Function(i) CDec(fak.GVSta.GetRowCellValue(i, fak.colRMS_IZLAZVPV))))
+                ' With the tariff E (17 %): 23.40 + 17.55.
+                Assert.Equal(40.95D, stavke.Sum(Function(i) CDec(fak.GVSta.GetRowCellValue(i, fak.colRMS_IZLAZMPV))))
                 ' The lines exported to Excel by their codes (the export menu's item).
                 GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(fak.btnExportExcelSifra, New Object() {Nothing})
                 Dim x = Application.OpenForms.OfType(Of ExportToExcelForm)().Single()
