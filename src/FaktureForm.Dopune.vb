@@ -495,9 +495,10 @@ Partial Public Class FaktureForm
     ''' <summary>Empties the header editors that LoadZaglavlje fills.</summary>
     Private Sub ClearZaglavlje()
         For Each t As Control In New Control() {txtBroj, txtObrJed, lbnObrJed, txtNapomena, txtKupac, lbnKupac, txtKontoPar, lbnKontoPar, txtPrimalac, txtPrimalacOpis,
-                                                 txtDpoDani, txtOtpremnica, txtBF, txtRF, txtOznaka, txtBrojIsporuke, txtVozac, lbnVozac, txtNarudzba}
+                                                 txtDpoDani, txtOtpremnica, txtBF, txtRF, txtOznaka, txtVozac, lbnVozac, txtNarudzba}
             t.Text = String.Empty
         Next
+        txtBrojIsporuke.Text = 0
         deDatum.EditValue = Nothing
         deDPO.EditValue = Nothing
         deDatumOtpreme.EditValue = Nothing
@@ -511,9 +512,10 @@ Partial Public Class FaktureForm
     ''' <summary>Empties the line editors that LoadStavku fills.</summary>
     Private Sub ClearStavke()
         txtSifra.EditValue = String.Empty
-        For Each t As Control In New Control() {lbnNaziv, lbnKataloski, lbnPakovanje, lbnGrupa, lbnLokacija, lblRMS_ID}
+        For Each t As Control In New Control() {lbnNaziv, lbnKataloski, lbnPakovanje, lbnGrupa, lbnLokacija}
             t.Text = String.Empty
         Next
+        lblRMS_ID.Text = "0"
         For Each c As Object In New Object() {ceKolicina, ceNC, ceMarza, ceMarzaPos, ceVPC, ceMPC, ceVPCPopust, ceMPCPopust,
                                                ceMarzaPosPopust, cePopustPos, cePopust, ceIznos, ceIznosBez, txtPorez, cePOSUdioZavoda}
             c.EditValue = 0D
@@ -538,6 +540,7 @@ Partial Public Class FaktureForm
         isNew = True
         clZag = New classRMZag
         zagid = NewInt()
+        PopulateGridNacinaPlacanja(zagid)
         deDatum.EditValue = FMDT(Now(), Microsoft.VisualBasic.DateFormat.ShortDate)
         txtBroj.Text = clZag.DajMiNoviBrojFakture(_Konto, Year(Now()), vrstaDokumenta, False, "")
         myFazRowIndex = 0
@@ -553,6 +556,7 @@ Partial Public Class FaktureForm
         SetHourGlass(True)
         ClearZaglavlje()
         LoadZaglavlje()
+        PopulateGridNacinaPlacanja(zagid)
         isNew = False
         LockBasicWindow(1)
         txtBroj.Focus()
@@ -582,6 +586,8 @@ Partial Public Class FaktureForm
     Private Sub NovaStavka(ByVal pritisnutoJeDugme As Boolean)
         If Not MozeUnosStavke(btnNovaStavka, pritisnutoJeDugme) Then Exit Sub
         zagid = GVZag.GetFocusedRowCellValue(colRMZ_ID)
+        ' The new line's object first: clearing the editors recalculates into clSta, and the one before may still be on its way to the server.
+        clSta = New classRMSta
         ClearStavke()
         If pritisnutoJeDugme Then
             GVSta.ClearColumnsFilter()
@@ -589,7 +595,6 @@ Partial Public Class FaktureForm
             myFasRowIndex = 0
         End If
         isNew = True
-        clSta = New classRMSta
         staid = NewInt()
         txtSifra.Focus()
     End Sub
@@ -768,6 +773,179 @@ Partial Public Class FaktureForm
     ''' <summary>Delete removes the focused payment method from the invoice's payments.</summary>
     Private Sub GVNacinPlacanja_KeyDown(sender As Object, e As KeyEventArgs) Handles GVNacinPlacanja.KeyDown
         If e.KeyCode = Keys.Delete AndAlso GVNacinPlacanja.FocusedRowHandle >= 0 Then GVNacinPlacanja.DeleteRow(GVNacinPlacanja.FocusedRowHandle)
+    End Sub
+#End Region
+
+#Region "Događaji bez rukovaoca (issue 16)"
+    ''' <summary>A complaint invoice shows the RF field (the document it complains of), which the designer hides, as FUFaktureForm shows its RF.</summary>
+    Private Sub ComboVrstaFakture_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboVrstaFakture.SelectedIndexChanged
+        Dim reklamirana As Boolean = (ComboVrstaFakture.SelectedIndex = VrsteFaktureIndex.ReklamiranaFaktura)
+        lblRF.Visible = reklamirana
+        txtRF.Visible = reklamirana
+    End Sub
+
+    ''' <summary>The price check of the focused invoice's lines, as the other goods documents open it.</summary>
+    Private Sub KontrolaCijenaIzvjestaj()
+        If GVSta.RowCount = 0 Then Exit Sub
+        If GVZag.FocusedRowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle Or GVZag.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle Then Exit Sub
+        Dim myForm As New RMKontrolaCijenaForm(vrstaDokumenta) With {.MdiParent = Me.MdiParent, .zagID = CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID))}
+        myForm.Show()
+    End Sub
+
+    Private Sub btnKontrolaCijena_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnKontrolaCijena.ItemClick
+        KontrolaCijenaIzvjestaj()
+    End Sub
+
+    Private Sub cm_KontrolaCijena_Click(sender As Object, e As EventArgs) Handles cm_KontrolaCijena.Click
+        KontrolaCijenaIzvjestaj()
+    End Sub
+
+    ''' <summary>The automatic invoices' overview, as the main window opens it (online only).</summary>
+    Private Sub cm_autoFakture_Click(sender As Object, e As EventArgs) Handles cm_autoFakture.Click
+        If gOnlineOffLine = 1 Then
+            Dim oTemp As New AutoFakturePregledForm
+            oTemp.MdiParent = Me.MdiParent
+            oTemp.Show()
+        Else
+            OpcijaNijeDostupnaUOffLine()
+        End If
+    End Sub
+
+    ''' <summary>A global discount on the focused invoice, as FaktureSchedule gives it; its lines reload after.</summary>
+    Private Sub cm_GlobPopust_Click(sender As Object, e As EventArgs) Handles cm_GlobPopust.Click
+        Dim myZaglID As Integer = NullToNula(GVZag.GetFocusedRowCellValue(colRMZ_ID))
+        If myZaglID > 0 Then
+            Dim cForm As New FaktureGlobaliPopustForm With {.myZagID = myZaglID, .MyCallBack = Sub() PopulateGridStavke(CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID))), .Owner = Me}
+            cForm.Show()
+        End If
+    End Sub
+
+    ''' <summary>Splits the checked lines of the focused invoice into a new invoice (FaktureSplitForm), which is then added to the list.</summary>
+    Private Sub cm_Split_Click(sender As Object, e As EventArgs) Handles cm_Split.Click
+        If GVZag.FocusedRowHandle < 0 OrElse GVSta.RowCount = 0 Then Exit Sub
+        Using f As New FaktureSplitForm With {.MyZagID = CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID)), .MyStaDT = CType(GCSta.DataSource, DataTable),
+                                              .MyCallBack = Sub(ID As String, isNoviDok As Boolean) PopulateCallBack(CInt(ID))}
+            f.ShowDialog(Me)
+        End Using
+    End Sub
+
+    ''' <summary>The labels of the listed invoices, as the list's context menu prints them (cm_LabelaDOC).</summary>
+    Private Sub btnPrintLabele_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPrintLabele.ItemClick
+        cm_LabelaDOC_Click(sender, EventArgs.Empty)
+    End Sub
+
+    ''' <summary>The price-change record of the invoices (ZPC) on the focused invoice's day in its warehouse: the levelling report without a levelling (ZagID -1).</summary>
+    Private Sub btnPrintZPC_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPrintZPC.ItemClick
+        If GVZag.FocusedRowHandle < 0 Then Exit Sub
+        Dim report As New RMNivelacijaReport(-1, CStr(GVZag.GetFocusedRowCellValue(colRMZ_DOK)), CDate(GVZag.GetFocusedRowCellValue(colRMZ_DATDOK)), _Konto, "")
+        Dim tool As New DevExpress.XtraReports.UI.ReportPrintTool(report)
+        tool.ShowRibbonPreview()
+    End Sub
+
+    ''' <summary>Lines of the focused invoice from the warehouse's inventory differences on its day (FaktureInvRazlike); the lines reload after.</summary>
+    Private Sub btnStavkeInvRazlike_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnStavkeInvRazlike.ItemClick
+        If GVZag.FocusedRowHandle < 0 Then Exit Sub
+        Dim zaZag As Integer = CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID))
+        Using f As New FaktureInvRazlike With {.ZagID = zaZag, .SkladID = _Konto, .VS = CShort(VrstaSkladista), .VD = CShort(vrstaDokumenta),
+                                               .NaDan = CDate(GVZag.GetFocusedRowCellValue(colRMZ_DATDOK)), .myCallBack = Sub() PopulateGridStavke(zaZag)}
+            f.ShowDialog(Me)
+        End Using
+    End Sub
+
+    ''' <summary>A return of goods: the service sets the focused invoice's prices to those of the partner's earlier invoices (Fakture_PovratRobe_OsvjeziPredhodneCijene); the lines reload after.</summary>
+    Private Sub cm_PovratRobe_Click(sender As Object, e As EventArgs) Handles cm_PovratRobe.Click
+        If GVZag.FocusedRowHandle < 0 Then Exit Sub
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
+            OpcijaNijeDostupnaUOffLine()
+            Exit Sub
+        End If
+        Dim zaZag As Integer = CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID))
+        Dim sMessage As String = String.Empty
+        Dim client As New CloudRM.CloudRMClient
+        client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        client.ClientCredentials.UserName.Password = gAutoLoginPassword
+        client.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRM"))
+        Try
+            sMessage = client.Fakture_PovratRobe_OsvjeziPredhodneCijene(gFirmaGUID, zaZag, NullToPrazno(GVZag.GetFocusedRowCellValue(colRMZ_PARTNER)), CShort(vrstaDokumenta))
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage(Me.Name & "-PovratRobe", ex.ToString)
+            Exit Sub
+        End Try
+        If Not String.IsNullOrEmpty(sMessage) Then WarningMessage(sMessage)
+        PopulateGridStavke(zaZag)
+    End Sub
+
+    ''' <summary>
+    ''' The focused invoice's lines to Excel (ExportToExcelForm, as the KIF export), each under the key the button
+    ''' names (the code, the entered barcode or the replacement code; with the name for kljuc "SIFRANAZIV"), with
+    ''' its quantity and price, as the contracts' lines are exported (ExportToExcelForm's UgovoriDobavljaci).
+    ''' </summary>
+    Private Sub ExportStavkiUExcel(ByVal kljuc As String, ByVal kolona As DevExpress.XtraGrid.Columns.GridColumn)
+        If GVSta.RowCount = 0 Then Exit Sub
+        Dim dt As New DataTable("Stavke")
+        dt.Columns.Add(If(kljuc = "SIFRANAZIV", "ŠIFRA", kljuc), GetType(System.String))
+        If kljuc = "SIFRANAZIV" Then dt.Columns.Add("NAZIV", GetType(System.String))
+        dt.Columns.Add("KOLIČINA", GetType(System.Decimal))
+        dt.Columns.Add("CIJENA", GetType(System.Decimal))
+        For i As Integer = 0 To GVSta.RowCount - 1
+            Dim dtRow As DataRow = dt.NewRow
+            dtRow.Item(0) = NullToPrazno(GVSta.GetRowCellValue(i, kolona))
+            If kljuc = "SIFRANAZIV" Then dtRow.Item("NAZIV") = NullToPrazno(GVSta.GetRowCellValue(i, colART_NAZIV))
+            dtRow.Item("KOLIČINA") = NullToNula(GVSta.GetRowCellValue(i, colRMS_IZLAZ))
+            dtRow.Item("CIJENA") = NullToNula(GVSta.GetRowCellValue(i, colRMS_VPC))
+            dt.Rows.Add(dtRow)
+        Next
+        dt.AcceptChanges()
+        Dim myShowExportDialog = New ExportToExcelForm With {.myFileName = "Export_Stavke_" & NullToPrazno(GVZag.GetFocusedRowCellValue(colRMZ_DOK)).Replace("/", "_"), .inDT = dt}
+        myShowExportDialog.Show()
+    End Sub
+
+    Private Sub btnExportExcelSifra_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnExportExcelSifra.ItemClick
+        ExportStavkiUExcel("ŠIFRA", colRMS_SIFRA)
+    End Sub
+
+    Private Sub btnExportExcelSifraNaziv_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnExportExcelSifraNaziv.ItemClick
+        ExportStavkiUExcel("SIFRANAZIV", colRMS_SIFRA)
+    End Sub
+
+    Private Sub btnExportExcelBarCode_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnExportExcelBarCode.ItemClick
+        ExportStavkiUExcel("BARKOD", colRMS_UNESENIBARKOD)
+    End Sub
+
+    Private Sub btnExportExcelZamjenska_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnExportExcelZamjenska.ItemClick
+        ExportStavkiUExcel("ZAMJENSKA", colART_ZAMJENSKI)
+    End Sub
+
+    ''' <summary>Another view of the article's info (comboInfoArtikla) reloads it, as on KalkulacijeForm.</summary>
+    Private Sub comboInfoArtikla_SelectedIndexChanged(sender As Object, e As EventArgs) Handles comboInfoArtikla.SelectedIndexChanged
+        If Not isLoading Then PrikaziInfoArtikla(txtSifra.Text)
+    End Sub
+
+    ''' <summary>
+    ''' The article's last purchase in the warehouse (for the invoice's partner) and its stock, loaded on a thread
+    ''' (classRMSta, as KalkulacijeForm loads them); they come back through PrikaziInfoZadnjaNabavaArtiklaCallBack2.
+    ''' </summary>
+    Private Sub PrikaziInfoArtikla(ByVal zaSifru As String)
+        If String.IsNullOrEmpty(zaSifru) Then Return
+        If gOnlineOffLine <> 1 Then
+            memoInfoArtikla.Text = "..:: OFFLINE ::.."
+            Return
+        End If
+        Dim clRMSta As New classRMSta(Me, "ZadnjaNabava", Name)
+        Dim iTip As Integer = comboInfoArtikla.SelectedIndex
+        Dim partner As String = NullToPrazno(GVZag.GetFocusedRowCellValue(colRMZ_PARTNER))
+        artikalInfoThread = New Threading.Thread(Sub() clRMSta.PrikaziInfoZadnjaNabavaArtiklaBezReportera(iTip, zaSifru, _Konto, partner))
+        artikalInfoThread.IsBackground = True
+        artikalInfoThread.Name = "ZadnjaNabava"
+        artikalInfoThread.Start()
+    End Sub
+
+    ''' <summary>The article's info text and its stock in the warehouse (lblSkladRaspolozivo, which the line's save checks the quantity against). Public: classRMSta calls it by name.</summary>
+    Public Sub PrikaziInfoZadnjaNabavaArtiklaCallBack2(msg As String, MinMarza As Decimal, Stanje As Decimal)
+        memoInfoArtikla.Text = msg
+        lblSkladRaspolozivo.Text = FormatNumber(Stanje, gK)
     End Sub
 #End Region
 

@@ -192,6 +192,34 @@ Partial Public Class Store
         Dim filteri = skalari.Where(Function(p) Not TypeOf p.Value Is Boolean AndAlso Not {"", "-1", "0"}.Contains(Convert.ToString(p.Value))).ToList()
         ' A delete or a read of one record (Load, Get ...) takes an id that names no column as the key (first column).
         Dim poKljucu = vrsta = VrstaOperacije.Brisanje OrElse {"Load", "Get", "Ucitaj", "Vrati", "Daj"}.Any(Function(g) op.Name.IndexOf(g, StringComparison.OrdinalIgnoreCase) >= 0)
+        ' The print's check of an invoice (KontrolaPrinta): how many lines the server keeps for the header ID.
+        If op.Name = "KontrolaPrinta" Then
+            Dim stavke As New DataSet("Robno")
+            SyncLock _lock
+                Dim kept = RobnaTabela(Kept(firma, "Robno", True), "tblRMSta")
+                stavke.Tables.Add(kept.Clone())
+                For Each r In kept.Select("RMZ_ID = " & CInt(ulaz("ID")))
+                    stavke.Tables(0).ImportRow(r)
+                Next
+            End SyncLock
+            Return New Dictionary(Of String, Object) From {{"", Napravi(op.ReturnType, "Result", stavke, vrsta, Nothing)}, {"Stavke", Napravi(GetType(Decimal), "Stavke", stavke, vrsta, Nothing)}}
+        End If
+        ' A new invoice's number (DajMiNoviBrojFakture): one more than the largest kept for the warehouse, kind and year,
+        ' in six digits as the program's own offline answer ("000001").
+        If op.Name = "DajMiNoviBrojFakture" Then
+            Dim broj As Integer = 0
+            SyncLock _lock
+                Dim ds = Kept(firma, "Robno", False)
+                If ds IsNot Nothing AndAlso ds.Tables.Contains("tblRMZag") Then
+                    For Each r As DataRow In ds.Tables("tblRMZag").Rows
+                        Dim n As Integer
+                        If Convert.ToString(r("RMZ_SKLADISTE")) = Convert.ToString(ulaz("skladiste")) AndAlso Convert.ToString(r("RMZ_VD")) = Convert.ToString(ulaz("vrstaDokumenta")) AndAlso
+                           Not IsDBNull(r("RMZ_DATDOK")) AndAlso CDate(r("RMZ_DATDOK")).Year = CInt(ulaz("godinaDokumenta")) AndAlso Integer.TryParse(Convert.ToString(r("RMZ_DOK")), n) Then broj = Math.Max(broj, n)
+                    Next
+                End If
+            End SyncLock
+            Return New Dictionary(Of String, Object) From {{"", (broj + 1).ToString("000000")}}
+        End If
         Dim izlaz As New Dictionary(Of String, Object)
         SyncLock _lock
             Dim id As Object = Nothing
