@@ -196,9 +196,9 @@ Partial Public Class Store
         If op.Name = "KontrolaPrinta" Then
             Dim stavke As New DataSet("Robno")
             SyncLock _lock
-                Dim kept = RobnaTabela(Kept(firma, "Robno", True), "tblRMSta")
-                stavke.Tables.Add(kept.Clone())
-                For Each r In kept.Select("RMZ_ID = " & CInt(ulaz("ID")))
+                Dim sve = RobnaTabela(Kept(firma, "Robno", True), "tblRMSta")
+                stavke.Tables.Add(sve.Clone())
+                For Each r In sve.Select("RMZ_ID = " & CInt(ulaz("ID")))
                     stavke.Tables(0).ImportRow(r)
                 Next
             End SyncLock
