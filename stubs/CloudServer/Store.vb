@@ -146,6 +146,8 @@ Public Class Store
                 For Each p In ulaz.Where(Function(x) skalari.Contains(x) OrElse (TypeOf x.Value Is Date AndAlso Not povratni.Contains(x.Key))).Where(Function(x) Not TypeOf x.Value Is Boolean)
                     red.Columns.Add(p.Key, p.Value.GetType())
                 Next
+                ' The row's own id (a value named ID: Sobe_Snimi sends it after the property's) is its key, wherever it is sent.
+                If red.Columns.Contains("ID") Then red.Columns("ID").SetOrdinal(0)
                 ' A date left empty comes as the least date: kept as no value.
                 Dim vrijednosti = red.Columns.Cast(Of DataColumn)().Select(Function(c) If(Date.MinValue.Equals(ulaz(c.ColumnName)), DBNull.Value, ulaz(c.ColumnName))).ToArray()
                 ' A family whose table the seed names keeps the values in that table's columns, in the order sent,
