@@ -64,7 +64,11 @@ Public Class RealCijeneForm
 
     Private Sub Novi()
         If dtMain Is Nothing Then Exit Sub
-        dtMain.Rows.Add(dtMain.NewRow)
+        Dim Red As DataRow = dtMain.NewRow
+        ' Nova cijena pripada objektu i vrsti troska koje ekran pokazuje (lista ih cita po njima).
+        If dtMain.Columns.Contains("ObjekatID") Then Red("ObjekatID") = ObjekatID()
+        If dtMain.Columns.Contains("TipTrosenja") Then Red("TipTrosenja") = CInt(NullToNula(cboTip.EditValue))
+        dtMain.Rows.Add(Red)
         GView.FocusedRowHandle = GView.RowCount - 1
     End Sub
 

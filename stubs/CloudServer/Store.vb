@@ -146,8 +146,10 @@ Public Class Store
                 For Each p In ulaz.Where(Function(x) skalari.Contains(x) OrElse (TypeOf x.Value Is Date AndAlso Not povratni.Contains(x.Key))).Where(Function(x) Not TypeOf x.Value Is Boolean)
                     red.Columns.Add(p.Key, p.Value.GetType())
                 Next
-                ' The row's own id (a value named ID: Sobe_Snimi sends it after the property's) is its key, wherever it is sent.
-                If red.Columns.Contains("ID") Then red.Columns("ID").SetOrdinal(0)
+                ' The row's own id (a value named ID, else one named after the family: TipID of TipVozila_Snimi) is its key,
+                ' wherever it is sent (Sobe_Snimi and TipVozila_Snimi send it after their parent's id).
+                Dim vlastiti = red.Columns.Cast(Of DataColumn)().OrderBy(Function(c) c.ColumnName <> "ID").FirstOrDefault(Function(c) c.ColumnName = "ID" OrElse (c.ColumnName.Length > 2 AndAlso c.ColumnName.EndsWith("ID") AndAlso porodica.StartsWith(c.ColumnName.Substring(0, c.ColumnName.Length - 2), StringComparison.OrdinalIgnoreCase)))
+                If vlastiti IsNot Nothing Then vlastiti.SetOrdinal(0)
                 ' A date left empty comes as the least date: kept as no value.
                 Dim vrijednosti = red.Columns.Cast(Of DataColumn)().Select(Function(c) If(Date.MinValue.Equals(ulaz(c.ColumnName)), DBNull.Value, ulaz(c.ColumnName))).ToArray()
                 ' A family whose table the seed names keeps the values in that table's columns, in the order sent,
@@ -217,6 +219,12 @@ Public Class Store
                 End If
             End If
             Dim pogled = NapraviPogled(Kept(firma, porodica, False), porodica, If(vrsta = VrstaOperacije.Citanje, filteri, New List(Of KeyValuePair(Of String, Object))), Kljuc(Kept(firma, porodica, False), poKljucu))
+            ' The makes' list (MarkeVozila_PopulateGrid) gives with them the types and models, which their own saves keep apart.
+            If op.Name = "MarkeVozila_PopulateGrid" Then
+                For Each p In {"TipVozila", "ModelVozila"}.Select(Function(x) Kept(firma, x, False)).Where(Function(x) x IsNot Nothing)
+                    pogled.Merge(p)
+                Next
+            End If
             If op.ReturnType IsNot Nothing Then izlaz("") = Napravi(op.ReturnType, "Result", pogled, vrsta, id)
             For Each p In op.Params.Where(Function(x) x.IsByRef)
                 izlaz(p.Name) = Napravi(p.Type, p.Name, pogled, vrsta, id, ulaz(p.Name))

@@ -19,12 +19,14 @@ Public Class JobsHotelSVTests
         server.Start()
     End Sub
 
-    ''' <summary>A seed folder with the company's retail warehouses (the program has no save of a warehouse).</summary>
+    ''' <summary>A seed folder with the company's retail and wholesale warehouses (the program has no save of a warehouse).</summary>
     Private Shared Function Skladista() As String
         Dim folder = Path.Combine(Path.GetTempPath(), "JobsHotelSVSeed")
         Directory.CreateDirectory(folder)
         File.WriteAllText(Path.Combine(folder, "Sklad.xml"), "<Sklad><tblSklad><SKL_ID>10</SKL_ID><SKL_NAZIV>Recepcija</SKL_NAZIV><SKL_VRSTA_SKLADISTA>2</SKL_VRSTA_SKLADISTA><SKL_AKTIVNO>true</SKL_AKTIVNO></tblSklad>" &
-                          "<tblSklad><SKL_ID>11</SKL_ID><SKL_NAZIV>Minibar</SKL_NAZIV><SKL_VRSTA_SKLADISTA>2</SKL_VRSTA_SKLADISTA><SKL_AKTIVNO>true</SKL_AKTIVNO></tblSklad></Sklad>")
+                          "<tblSklad><SKL_ID>11</SKL_ID><SKL_NAZIV>Minibar</SKL_NAZIV><SKL_VRSTA_SKLADISTA>2</SKL_VRSTA_SKLADISTA><SKL_AKTIVNO>true</SKL_AKTIVNO></tblSklad>" &
+                          "<tblSklad><SKL_ID>20</SKL_ID><SKL_NAZIV>Dijelovi VP</SKL_NAZIV><SKL_VRSTA_SKLADISTA>1</SKL_VRSTA_SKLADISTA><SKL_AKTIVNO>true</SKL_AKTIVNO></tblSklad>" &
+                          "<tblSklad><SKL_ID>21</SKL_ID><SKL_NAZIV>Ulje VP</SKL_NAZIV><SKL_VRSTA_SKLADISTA>1</SKL_VRSTA_SKLADISTA><SKL_AKTIVNO>true</SKL_AKTIVNO></tblSklad></Sklad>")
         Return folder
     End Function
 
@@ -60,6 +62,26 @@ Public Class JobsHotelSVTests
         f.DefinicijaPravaPoLicenci()
         SacekajUcitavanja()
         Return f
+    End Function
+
+    ''' <summary>
+    ''' Opens an MDI screen from a ribbon command whose caption its group shares (SV "postavke"): the page's menu holds
+    ''' the group as a submenu of that text, and the command is the item of that text with no submenu of its own.
+    ''' </summary>
+    Private Shared Function OtvoriStavku(Of T As Form)(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As T
+        Dim h = f.Handle
+        Dim svi = Function(items As ToolStripItemCollection) items.OfType(Of ToolStripMenuItem)()
+        Dim stranica = svi(CType(f.RibonAplikacije, MenuStrip).Items).Single(Function(x) x.Text = strana.Text)
+        Dim stavke As New List(Of ToolStripMenuItem)
+        Dim obidji As Action(Of ToolStripItemCollection) = Sub(items)
+                                                               For Each mi In svi(items)
+                                                                   If mi.Text = komanda.Caption AndAlso mi.DropDownItems.Count = 0 Then stavke.Add(mi)
+                                                                   obidji(mi.DropDownItems)
+                                                               Next
+                                                           End Sub
+        obidji(stranica.DropDownItems)
+        stavke.Single().PerformClick()
+        Return f.MdiChildren.OfType(Of T)().Single()
     End Function
 
     Private Shared Function Redovi(ByVal g As DevExpress.XtraGrid.Views.Grid.GridView) As List(Of DataRow)
@@ -118,6 +140,117 @@ Public Class JobsHotelSVTests
             Assert.Equal(3, CInt(sobe.Single(Function(r) CStr(r("Broj")) = "102")("Kapacitet")))
             Assert.Equal(2, sobe.Select(Function(r) CInt(r("ID"))).Distinct().Count())
             s.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SVMarkeVozilaSavesMakesTypesOfAMakeAndModelsOfATypeAndWarnsOfAnEmptyName()
+        Using f = Glavna()
+            Dim m = Otvori(Of SVMarkeVozila)(f, f.rpSERVISI, f.btnSV_Marke)
+            Dim unesi = Sub(novi As Control, naziv As String)
+                            Klik(novi)
+                            m.txtNaziv.Text = naziv
+                            Klik(m.btnNoviModel)
+                        End Sub
+            unesi(m.btnNoviMarka, "Volkswagen")
+            unesi(m.btnNoviMarka, "Skoda")
+            Klik(m.btnNoviMarka)
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(m.btnNoviModel)))
+            Assert.True(m.PNL.Visible)
+            Klik(m.btnIzmjeniModel)
+            m.GVMarke.FocusedRowHandle = Redovi(m.GVMarke).FindIndex(Function(r) CStr(r("MV_NAZIV")) = "Volkswagen")
+            unesi(m.btnNoviTip, "Golf")
+            unesi(m.btnNoviTip, "Passat")
+            m.GVTipovi.FocusedRowHandle = Redovi(m.GVTipovi).FindIndex(Function(r) CStr(r("TV_NAZIV")) = "Golf")
+            unesi(m.btnNoviModel, "Golf 8")
+            unesi(m.btnNoviModel, "Golf GTI")
+            m.Close()
+            m = Otvori(Of SVMarkeVozila)(f, f.rpSERVISI, f.btnSV_Marke)
+            Assert.Equal({"Skoda", "Volkswagen"}, Redovi(m.GVMarke).Select(Function(r) CStr(r("MV_NAZIV"))).OrderBy(Function(x) x))
+            m.GVMarke.FocusedRowHandle = Redovi(m.GVMarke).FindIndex(Function(r) CStr(r("MV_NAZIV")) = "Skoda")
+            Assert.Equal(0, m.GVTipovi.RowCount)
+            m.GVMarke.FocusedRowHandle = Redovi(m.GVMarke).FindIndex(Function(r) CStr(r("MV_NAZIV")) = "Volkswagen")
+            Assert.Equal({"Golf", "Passat"}, Redovi(m.GVTipovi).Select(Function(r) CStr(r("TV_NAZIV"))).OrderBy(Function(x) x))
+            m.GVTipovi.FocusedRowHandle = Redovi(m.GVTipovi).FindIndex(Function(r) CStr(r("TV_NAZIV")) = "Golf")
+            Assert.Equal({"Golf 8", "Golf GTI"}, Redovi(m.GVModeli).Select(Function(r) CStr(r("MO_NAZIV"))).OrderBy(Function(x) x))
+            m.GVTipovi.FocusedRowHandle = Redovi(m.GVTipovi).FindIndex(Function(r) CStr(r("TV_NAZIV")) = "Passat")
+            Assert.Equal(0, m.GVModeli.RowCount)
+            m.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SVPostavkeSavesTheWarehousesOfTwoServicesAndMakesOneTheDefault()
+        Using f = Glavna()
+            Dim p = OtvoriStavku(Of SVPostavkeForm)(f, f.rpSERVISI, f.btnSV_Postavke)
+            For Each par In {({20S, 10S}), ({21S, 11S})}
+                Klik(p.btnNovi)
+                p.cboKontoVeleprodaje.EditValue = par(0)
+                p.cboKontoMaloprodaje.EditValue = par(1)
+                Klik(p.btnPrint)
+                Assert.True(p.GControl.Visible)
+            Next
+            p.Close()
+            p = OtvoriStavku(Of SVPostavkeForm)(f, f.rpSERVISI, f.btnSV_Postavke)
+            Dim servisi = Redovi(p.GView)
+            Assert.Equal({10, 11}, servisi.Select(Function(r) CInt(r("SKLADISTEMAL"))).OrderBy(Function(x) x))
+            Dim i = servisi.FindIndex(Function(r) CInt(r("SKLADISTEVEL")) = 21)
+            Assert.Equal(11, CInt(servisi(i)("SKLADISTEMAL")))
+            Assert.Equal(0, CInt(servisi(i)("SKLADISTESTARIDIJELOVI")))
+            p.GView.FocusedRowHandle = i
+            Klik(p.btnIzmjeni)
+            Assert.Equal(21, CInt(p.cboKontoVeleprodaje.EditValue))
+            Klik(p.cmdDefault)
+            Assert.Equal(CInt(servisi(i)("ID")), gServisiVozilaObjekatID)
+            Klik(p.btnIzlaz)
+            p.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RealCijeneSavesThePricesOfAnObjectEachUnderItsKind()
+        Using f = Glavna()
+            For Each par In {({"1", "Poslovni centar"}), ({"2", "Stambena zgrada"})}
+                Dim o = Otvori(Of RealObjektiForm)(f, f.rpREAL, f.realObjekti)
+                Klik(o.btnNovi)
+                o.txtID.Text = par(0)
+                o.txtNaziv.Text = par(1)
+                o.cboSkladiste.EditValue = 10
+                Klik(o.btnPrintaj)
+                o.Close()
+            Next
+            Dim c = Otvori(Of RealCijeneForm)(f, f.rpREAL, f.realCijene)
+            Dim naObjekat = Sub(id As String) c.GVObjekti.FocusedRowHandle = Redovi(c.GVObjekti).FindIndex(Function(r) CStr(r("OB_ID")) = id)
+            Dim unesi = Sub(naziv As String, cijena As Decimal)
+                            Klik(c.btnNovi)
+                            c.GView.SetFocusedRowCellValue("Naziv", naziv)
+                            c.GView.SetFocusedRowCellValue("Cijena", cijena)
+                        End Sub
+            naObjekat("1")
+            c.cboTip.EditValue = CInt(IndividualnaPotrosnjaForm.TipPotrosnje.Voda)
+            unesi("Voda m3", 1.25D)
+            unesi("Kanalizacija m3", 0.8D)
+            Klik(c.btnNovi)
+            Klik(c.btnBrisi)
+            Assert.Equal(2, c.Snimi())
+            c.cboTip.EditValue = CInt(IndividualnaPotrosnjaForm.TipPotrosnje.Plin)
+            unesi("Plin m3", 0.95D)
+            Klik(c.btnSnimi)
+            naObjekat("2")
+            unesi("Plin m3", 1.05D)
+            Klik(c.btnSnimi)
+            c.Close()
+            c = Otvori(Of RealCijeneForm)(f, f.rpREAL, f.realCijene)
+            Dim cijene = Function() Redovi(c.GView).ToDictionary(Function(r) CStr(r("Naziv")), Function(r) CDec(r("Cijena")))
+            naObjekat("1")
+            c.cboTip.EditValue = CInt(IndividualnaPotrosnjaForm.TipPotrosnje.Voda)
+            Assert.Equal({"Kanalizacija m3", "Voda m3"}, cijene().Keys.OrderBy(Function(x) x))
+            Assert.Equal(1.25D, cijene()("Voda m3"))
+            c.cboTip.EditValue = CInt(IndividualnaPotrosnjaForm.TipPotrosnje.Plin)
+            Assert.Equal(0.95D, cijene().Single().Value)
+            naObjekat("2")
+            Assert.Equal(1.05D, cijene().Single().Value)
+            c.Close()
         End Using
     End Sub
 
