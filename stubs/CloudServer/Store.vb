@@ -130,6 +130,9 @@ Public Class Store
                 Case "GKPrometSvega" : Return Promet(firma, CInt(ulaz("iVrsta")))
             End Select
         End If
+        ' The hotel's settings and the visit window's lookups are made from the kept property, rooms, room types and categories, articles and prices.
+        Dim hotel = If(op.Contract = "ICloudHotel", Hotel(firma, op, ulaz), Nothing)
+        If hotel IsNot Nothing Then Return hotel
         ' The values sent (not the ByRef ones, which come back): scalars filter a read or a delete, and a save of scalars alone keeps them.
         Dim povratni = op.Params.Where(Function(p) p.IsByRef).Select(Function(p) p.Name).ToList()
         Dim skalari = ulaz.Where(Function(p) Not povratni.Contains(p.Key) AndAlso p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) < 0 AndAlso p.Value IsNot Nothing AndAlso (TypeOf p.Value Is String OrElse p.Value.GetType().IsPrimitive OrElse TypeOf p.Value Is Decimal OrElse TypeOf p.Value Is Guid)).ToList()
@@ -328,6 +331,60 @@ Public Class Store
         Dim odgovor As New DataSet("Izvjestaji1")
         odgovor.Tables.Add(t)
         Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
+    End Function
+
+    ''' <summary>
+    ''' The hotel's answers made from what was kept: the property's settings (GetHotelDefaults, from its Objekti row), the
+    ''' visit window's rooms of the property, room types and categories (VM value, DM shown) and services (the articles
+    ''' priced in the hotel's warehouse); Nothing for other operations.
+    ''' </summary>
+    Private Function Hotel(firma As String, op As Operacija, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        Dim redovi = Function(porodica As String) As IEnumerable(Of DataRow)
+                         Dim ds = Kept(firma, porodica, False)
+                         Return If(ds Is Nothing OrElse ds.Tables.Count = 0, New DataRow() {}, ds.Tables(0).Rows.Cast(Of DataRow)().ToArray())
+                     End Function
+        Dim tabela = Function(ds As DataSet, ime As String, kolone As String()) As DataTable
+                         Dim t = ds.Tables.Add(ime)
+                         For Each k In kolone
+                             t.Columns.Add(k, If(k = "VM" AndAlso ime = "Sobe", GetType(Integer), If(k = "SKC_CIJENASA", GetType(Decimal), GetType(String))))
+                         Next
+                         Return t
+                     End Function
+        Dim odgovor As New DataSet(op.Name)
+        SyncLock _lock
+            Select Case op.Name
+                Case "GetHotelDefaults"
+                    Dim t = tabela(odgovor, "HotelDefaults", {"OBJEKATID", "OB_NAZIV", "SKLADISTEID", "SKLADISTEMINIID", "START", "END"})
+                    For Each r In redovi("Objekti").Where(Function(x) Convert.ToString(x("OBJ_ID")) = Convert.ToString(ulaz("ObjekatID")))
+                        t.Rows.Add(r("OBJ_ID"), r("OBJ_NAZIV"), r("OBJ_SKLADISTE"), r("OBJ_SKLADISTEMINI"), r("OBJ_START"), r("OBJ_END"))
+                    Next
+                Case "Posjete_PopulateRepositorySobe"
+                    Dim t = tabela(odgovor, "Sobe", {"VM", "DM", "SOB_TIPID", "SOB_KATEGORIJAID"})
+                    For Each r In redovi("Sobe").Where(Function(x) Convert.ToString(x("ObjekatID")) = Convert.ToString(ulaz("ObjekatID")))
+                        t.Rows.Add(r("ID"), r("Broj"), r("Tip"), r("Kat"))
+                    Next
+                Case "Posjete_PopulateRepositoryTipKat"
+                    For Each porodica In {"TipoviSoba", "KategorijeSoba"}
+                        Dim t = tabela(odgovor, porodica, {"VM", "DM"})
+                        For Each r In redovi(porodica)
+                            t.Rows.Add(r(0), r(1))
+                        Next
+                    Next
+                Case "Posjete_PopulateRepositoryUsluge"
+                    Dim t = tabela(odgovor, "Usluge", {"VM", "DM", "NAZIV", "GRUPA", "SKC_CIJENASA", "SKC_AKTIVNO", "TIPNIZ", "TIPFLAG", "KATNIZ", "KATFLAG"})
+                    For Each c In redovi("SkladCijene_Stream").Where(Function(x) Convert.ToString(x("SKC_SKLADISTE")) = Convert.ToString(ulaz("SkladID")))
+                        Dim a = redovi("Artikli").FirstOrDefault(Function(x) Convert.ToString(x("ART_SIFRA")) = Convert.ToString(c("SKC_SIFRA")))
+                        If a IsNot Nothing Then t.Rows.Add(a("ART_SIFRA"), a("ART_NAZIV"), a("ART_NAZIV"), a("ART_GRUPA"), c("SKC_CIJENASA"), If(IsDBNull(c("SKC_AKTIVNO")), "1", c("SKC_AKTIVNO")), "", "0", "", "0")
+                    Next
+                Case Else
+                    Return Nothing
+            End Select
+        End SyncLock
+        Dim izlaz As New Dictionary(Of String, Object) From {{"", odgovor}}
+        For Each p In op.Params.Where(Function(x) x.IsByRef)
+            izlaz(p.Name) = ""
+        Next
+        Return izlaz
     End Function
 
     Private Shared Function Pristaje(v As Object, t As Type) As Boolean

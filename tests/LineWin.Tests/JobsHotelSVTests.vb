@@ -27,6 +27,12 @@ Public Class JobsHotelSVTests
                           "<tblSklad><SKL_ID>11</SKL_ID><SKL_NAZIV>Minibar</SKL_NAZIV><SKL_VRSTA_SKLADISTA>2</SKL_VRSTA_SKLADISTA><SKL_AKTIVNO>true</SKL_AKTIVNO></tblSklad>" &
                           "<tblSklad><SKL_ID>20</SKL_ID><SKL_NAZIV>Dijelovi VP</SKL_NAZIV><SKL_VRSTA_SKLADISTA>1</SKL_VRSTA_SKLADISTA><SKL_AKTIVNO>true</SKL_AKTIVNO></tblSklad>" &
                           "<tblSklad><SKL_ID>21</SKL_ID><SKL_NAZIV>Ulje VP</SKL_NAZIV><SKL_VRSTA_SKLADISTA>1</SKL_VRSTA_SKLADISTA><SKL_AKTIVNO>true</SKL_AKTIVNO></tblSklad></Sklad>")
+        ' The hotel's services: articles priced in its front-desk warehouse (10), and a country for the guests.
+        File.WriteAllText(Path.Combine(folder, "Artikli.xml"), "<Artikli><tblArtikli><ART_SIFRA>N1</ART_SIFRA><ART_NAZIV>Nocenje</ART_NAZIV><ART_JM>kom</ART_JM><ART_GRUPA>1</ART_GRUPA></tblArtikli>" &
+                          "<tblArtikli><ART_SIFRA>P1</ART_SIFRA><ART_NAZIV>Polupansion</ART_NAZIV><ART_JM>kom</ART_JM><ART_GRUPA>1</ART_GRUPA></tblArtikli></Artikli>")
+        File.WriteAllText(Path.Combine(folder, "SkladCijene_Stream.xml"), "<SkladCijene_Stream><tblSkladCijene><SKC_SKLADISTE>10</SKC_SKLADISTE><SKC_SIFRA>N1</SKC_SIFRA><SKC_CIJENASA>80</SKC_CIJENASA><SKC_AKTIVNO>1</SKC_AKTIVNO></tblSkladCijene>" &
+                          "<tblSkladCijene><SKC_SKLADISTE>10</SKC_SKLADISTE><SKC_SIFRA>P1</SKC_SIFRA><SKC_CIJENASA>110</SKC_CIJENASA><SKC_AKTIVNO>1</SKC_AKTIVNO></tblSkladCijene></SkladCijene_Stream>")
+        File.WriteAllText(Path.Combine(folder, "Drzave.xml"), "<Drzave><tblDrzave><DRZAVA_ID>1</DRZAVA_ID><DR_IME>Bosna i Hercegovina</DR_IME><DR_AKTIVNO>1</DR_AKTIVNO></tblDrzave></Drzave>")
         Return folder
     End Function
 
@@ -251,6 +257,60 @@ Public Class JobsHotelSVTests
             naObjekat("2")
             Assert.Equal(1.05D, cijene().Single().Value)
             c.Close()
+        End Using
+    End Sub
+
+    ''' <summary>Rooms 101 and 102 of the property, saved through the room list.</summary>
+    Private Shared Sub Sobe(ByVal f As MainForm)
+        Dim s = Otvori(Of SobeForm)(f, f.rpHOTEL, f.hotSobe)
+        For Each broj In {"101", "102"}
+            Klik(s.btnNovi)
+            s.txtBroj.Text = broj
+            s.cboTip.EditValue = "DBL"
+            s.cboKat.EditValue = "LUX"
+            Klik(s.btnSnimi)
+        Next
+        s.Close()
+    End Sub
+
+    <Fact>
+    Public Sub HotelCheckInTakesTwoWalkInGuestsAndWarnsOfAMissingGuestName()
+        Using f = Glavna()
+            Hotel(f)
+            TipoviKategorije(f)
+            Sobe(f)
+            Dim p = Otvori(Of PosjeteSingleWin)(f, f.rpHOTEL, f.hotCheckIn)
+            Dim sobe = CType(p.gboSoba.Properties.DataSource, DataTable).Rows.Cast(Of DataRow)().ToDictionary(Function(r) CStr(r("DM")), Function(r) CInt(r("VM")))
+            Dim snimljeni As New List(Of String)
+            p.myCallBack = Sub(id, novi) snimljeni.Add(id)
+            For Each par In {({"Ana Anic", "101", "N1"}), ({"Marko Maric", "102", "P1"})}
+                p.txtOsobaIme.Text = par(0)
+                p.cboTip.EditValue = "DBL"
+                p.cboKat.EditValue = "LUX"
+                p.gboSoba.EditValue = sobe(par(1))
+                p.gboUsluga.EditValue = par(2)
+                p.cboDrzava.EditValue = 1
+                Klik(p.btnNew)
+            Next
+            Assert.Equal(2, snimljeni.Count)
+            p.cboTip.EditValue = "DBL"
+            p.cboKat.EditValue = "LUX"
+            p.gboSoba.EditValue = sobe("101")
+            p.gboUsluga.EditValue = "N1"
+            p.cboDrzava.EditValue = 1
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(p.btnNew)))
+            Assert.Equal(2, snimljeni.Count)
+            p.Close()
+            ' The stay as the front desk opens it (View of its id): the program's own load of the saved stay.
+            For Each par In {({snimljeni(0), "Ana Anic", "101", "N1"}), ({snimljeni(1), "Marko Maric", "102", "P1"})}
+                Dim v As New PosjeteSingleWin With {.MdiParent = f, .MyVrstaPoziva = PosjetaVrstaPoziva.View, .MyID = CInt(par(0))}
+                v.Show()
+                Assert.Equal(par(1), v.txtOsobaIme.Text)
+                Assert.Equal(sobe(par(2)), CInt(v.gboSoba.EditValue))
+                Assert.Equal(par(3), CStr(v.gboUsluga.EditValue))
+                Assert.True(CBool(v.ceCheckIn.EditValue))
+                v.Close()
+            Next
         End Using
     End Sub
 
