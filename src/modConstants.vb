@@ -7,7 +7,7 @@
 ''' </summary>
 Module modConstants
 
-    Friend gLanguage As String
+    Friend gLanguage As String = "Bosanski"
     Friend gManager As Integer
     Friend gShowTodo As Boolean
     Friend gFirmaGUID As String

@@ -131,8 +131,8 @@ Public Class Store
             End Select
         End If
         ' The hotel's settings and the visit window's lookups are made from the kept property, rooms, room types and categories, articles and prices.
-        Dim hotel = If(op.Contract = "ICloudHotel", Hotel(firma, op, ulaz), Nothing)
-        If hotel IsNot Nothing Then Return hotel
+        Dim hotelski = If(op.Contract = "ICloudHotel", Hotel(firma, op, ulaz), Nothing)
+        If hotelski IsNot Nothing Then Return hotelski
         ' The values sent (not the ByRef ones, which come back): scalars filter a read or a delete, and a save of scalars alone keeps them.
         Dim povratni = op.Params.Where(Function(p) p.IsByRef).Select(Function(p) p.Name).ToList()
         Dim skalari = ulaz.Where(Function(p) Not povratni.Contains(p.Key) AndAlso p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) < 0 AndAlso p.Value IsNot Nothing AndAlso (TypeOf p.Value Is String OrElse p.Value.GetType().IsPrimitive OrElse TypeOf p.Value Is Decimal OrElse TypeOf p.Value Is Guid)).ToList()
@@ -346,7 +346,7 @@ Public Class Store
         Dim tabela = Function(ds As DataSet, ime As String, kolone As String()) As DataTable
                          Dim t = ds.Tables.Add(ime)
                          For Each k In kolone
-                             t.Columns.Add(k, If(k = "VM" AndAlso ime = "Sobe", GetType(Integer), If(k = "SKC_CIJENASA", GetType(Decimal), GetType(String))))
+                             t.Columns.Add(k, If((k = "VM" AndAlso ime = "Sobe") OrElse {"SKC_AKTIVNO", "TIPFLAG", "KATFLAG"}.Contains(k), GetType(Integer), If(k = "SKC_CIJENASA", GetType(Decimal), GetType(String))))
                          Next
                          Return t
                      End Function
@@ -374,7 +374,7 @@ Public Class Store
                     Dim t = tabela(odgovor, "Usluge", {"VM", "DM", "NAZIV", "GRUPA", "SKC_CIJENASA", "SKC_AKTIVNO", "TIPNIZ", "TIPFLAG", "KATNIZ", "KATFLAG"})
                     For Each c In redovi("SkladCijene_Stream").Where(Function(x) Convert.ToString(x("SKC_SKLADISTE")) = Convert.ToString(ulaz("SkladID")))
                         Dim a = redovi("Artikli").FirstOrDefault(Function(x) Convert.ToString(x("ART_SIFRA")) = Convert.ToString(c("SKC_SIFRA")))
-                        If a IsNot Nothing Then t.Rows.Add(a("ART_SIFRA"), a("ART_NAZIV"), a("ART_NAZIV"), a("ART_GRUPA"), c("SKC_CIJENASA"), If(IsDBNull(c("SKC_AKTIVNO")), "1", c("SKC_AKTIVNO")), "", "0", "", "0")
+                        If a IsNot Nothing Then t.Rows.Add(a("ART_SIFRA"), a("ART_NAZIV"), a("ART_NAZIV"), a("ART_GRUPA"), c("SKC_CIJENASA"), If(IsDBNull(c("SKC_AKTIVNO")), 1, c("SKC_AKTIVNO")), "", 0, "", 0)
                     Next
                 Case Else
                     Return Nothing

@@ -261,7 +261,7 @@ Public Class JobsHotelSVTests
     End Sub
 
     ''' <summary>Rooms 101 and 102 of the property, saved through the room list.</summary>
-    Private Shared Sub Sobe(ByVal f As MainForm)
+    Private Shared Sub SobeHotela(ByVal f As MainForm)
         Dim s = Otvori(Of SobeForm)(f, f.rpHOTEL, f.hotSobe)
         For Each broj In {"101", "102"}
             Klik(s.btnNovi)
@@ -278,8 +278,9 @@ Public Class JobsHotelSVTests
         Using f = Glavna()
             Hotel(f)
             TipoviKategorije(f)
-            Sobe(f)
-            Dim p = Otvori(Of PosjeteSingleWin)(f, f.rpHOTEL, f.hotCheckIn)
+            SobeHotela(f)
+            Dim p As PosjeteSingleWin = Nothing
+            Assert.Equal(0, ZatvoriPoruke(Sub() p = Otvori(Of PosjeteSingleWin)(f, f.rpHOTEL, f.hotCheckIn)))
             Dim sobe = CType(p.gboSoba.Properties.DataSource, DataTable).Rows.Cast(Of DataRow)().ToDictionary(Function(r) CStr(r("DM")), Function(r) CInt(r("VM")))
             Dim snimljeni As New List(Of String)
             p.myCallBack = Sub(id, novi) snimljeni.Add(id)
@@ -293,6 +294,8 @@ Public Class JobsHotelSVTests
                 Klik(p.btnNew)
             Next
             Assert.Equal(2, snimljeni.Count)
+            ' "Save/New" keeps the last guest's name: a person clears it.
+            p.txtOsobaIme.Text = ""
             p.cboTip.EditValue = "DBL"
             p.cboKat.EditValue = "LUX"
             p.gboSoba.EditValue = sobe("101")
@@ -304,7 +307,7 @@ Public Class JobsHotelSVTests
             ' The stay as the front desk opens it (View of its id): the program's own load of the saved stay.
             For Each par In {({snimljeni(0), "Ana Anic", "101", "N1"}), ({snimljeni(1), "Marko Maric", "102", "P1"})}
                 Dim v As New PosjeteSingleWin With {.MdiParent = f, .MyVrstaPoziva = PosjetaVrstaPoziva.View, .MyID = CInt(par(0))}
-                v.Show()
+                Assert.Equal(0, ZatvoriPoruke(Sub() v.Show()))
                 Assert.Equal(par(1), v.txtOsobaIme.Text)
                 Assert.Equal(sobe(par(2)), CInt(v.gboSoba.EditValue))
                 Assert.Equal(par(3), CStr(v.gboUsluga.EditValue))
