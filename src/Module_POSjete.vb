@@ -5,7 +5,7 @@ Public Module modPosjete
     ''' </summary>
     Public Enum PosjetaVrstaPoziva As Int16
         Rezervacija = 0
-        NoviEdit = 1
+        NoviEdit = 0
         WalkIn = 2
         View = 3
     End Enum

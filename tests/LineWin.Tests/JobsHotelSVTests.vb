@@ -274,44 +274,55 @@ Public Class JobsHotelSVTests
     End Sub
 
     <Fact>
-    Public Sub HotelCheckInTakesTwoWalkInGuestsAndWarnsOfAMissingGuestName()
+    Public Sub HotelCheckInAndReservationSaveTheirStaysAndWarnOfAMissingField()
         Using f = Glavna()
             Hotel(f)
             TipoviKategorije(f)
             SobeHotela(f)
-            Dim p As PosjeteSingleWin = Nothing
-            Assert.Equal(0, ZatvoriPoruke(Sub() p = Otvori(Of PosjeteSingleWin)(f, f.rpHOTEL, f.hotCheckIn)))
-            Dim sobe = CType(p.gboSoba.Properties.DataSource, DataTable).Rows.Cast(Of DataRow)().ToDictionary(Function(r) CStr(r("DM")), Function(r) CInt(r("VM")))
             Dim snimljeni As New List(Of String)
-            p.myCallBack = Sub(id, novi) snimljeni.Add(id)
-            For Each par In {({"Ana Anic", "101", "N1"}), ({"Marko Maric", "102", "P1"})}
+            Dim prozor = Function(komanda As Object) As PosjeteSingleWin
+                             Dim w As PosjeteSingleWin = Nothing
+                             Assert.Equal(0, ZatvoriPoruke(Sub() w = Otvori(Of PosjeteSingleWin)(f, f.rpHOTEL, komanda)))
+                             w.myCallBack = Sub(id, novi) snimljeni.Add(id)
+                             Return w
+                         End Function
+            ' Check-in: a walk-in stay from today, with guest, room, service and country; no reservation part.
+            Dim p = prozor(f.hotCheckIn)
+            Assert.False(p.GCRez.Visible)
+            Dim sobe = CType(p.gboSoba.Properties.DataSource, DataTable).Rows.Cast(Of DataRow)().ToDictionary(Function(r) CStr(r("DM")), Function(r) CInt(r("VM")))
+            For Each par In {({"Ana Anic", "101", "N1"}), ({"Marko Maric", "102", "P1"}), ({"", "101", "N1"})}
+                ' "Save/New" keeps the last guest's name: a person clears it.
                 p.txtOsobaIme.Text = par(0)
                 p.cboTip.EditValue = "DBL"
                 p.cboKat.EditValue = "LUX"
                 p.gboSoba.EditValue = sobe(par(1))
                 p.gboUsluga.EditValue = par(2)
                 p.cboDrzava.EditValue = 1
-                Klik(p.btnNew)
+                Assert.Equal(If(par(0) = "", 1, 0), ZatvoriPoruke(Sub() Klik(p.btnNew)))
             Next
             Assert.Equal(2, snimljeni.Count)
-            ' "Save/New" keeps the last guest's name: a person clears it.
-            p.txtOsobaIme.Text = ""
-            p.cboTip.EditValue = "DBL"
-            p.cboKat.EditValue = "LUX"
-            p.gboSoba.EditValue = sobe("101")
-            p.gboUsluga.EditValue = "N1"
-            p.cboDrzava.EditValue = 1
-            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(p.btnNew)))
-            Assert.Equal(2, snimljeni.Count)
             p.Close()
-            ' The stay as the front desk opens it (View of its id): the program's own load of the saved stay.
-            For Each par In {({snimljeni(0), "Ana Anic", "101", "N1"}), ({snimljeni(1), "Marko Maric", "102", "P1"})}
+            ' Reservation: a stay to come (today to tomorrow), type and category only; one without a category.
+            Dim rez = prozor(f.hotRezervacija)
+            Assert.True(rez.GCRez.Visible)
+            rez.cboTip.EditValue = "DBL"
+            rez.cboKat.EditValue = "LUX"
+            rez.txtNapomenaRez.Text = "Grupa Sajam"
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(rez.btnNew)))
+            rez.cboTip.EditValue = "DBL"
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(rez.btnNew)))
+            Assert.Equal(3, snimljeni.Count)
+            rez.Close()
+            ' Each stay as the front desk opens it (View of its id): the program's own load of the saved stay.
+            For Each par In {({snimljeni(0), "Ana Anic", "101", "N1", "True"}), ({snimljeni(1), "Marko Maric", "102", "P1", "True"}), ({snimljeni(2), "", "", "", "False"})}
                 Dim v As New PosjeteSingleWin With {.MdiParent = f, .MyVrstaPoziva = PosjetaVrstaPoziva.View, .MyID = CInt(par(0))}
                 Assert.Equal(0, ZatvoriPoruke(Sub() v.Show()))
                 Assert.Equal(par(1), v.txtOsobaIme.Text)
-                Assert.Equal(sobe(par(2)), CInt(v.gboSoba.EditValue))
-                Assert.Equal(par(3), CStr(v.gboUsluga.EditValue))
-                Assert.True(CBool(v.ceCheckIn.EditValue))
+                If par(2) <> "" Then Assert.Equal(sobe(par(2)), CInt(v.gboSoba.EditValue))
+                Assert.Equal(par(3), Convert.ToString(v.gboUsluga.EditValue))
+                Assert.Equal(CBool(par(4)), CBool(v.ceCheckIn.EditValue))
+                Assert.Equal("DBL", CStr(v.cboTip.EditValue))
+                If par(4) = "False" Then Assert.Equal("Grupa Sajam", v.txtNapomenaRez.Text)
                 v.Close()
             Next
         End Using
