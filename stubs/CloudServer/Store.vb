@@ -130,7 +130,7 @@ Public Class Store
                 Case "GKPrometSvega" : Return Promet(firma, CInt(ulaz("iVrsta")))
             End Select
         End If
-        ' The hotel's settings and the visit window's lookups are made from the kept property, rooms, room types and categories, articles and prices.
+        ' The hotel's settings, the visit window's lookups and the guest lists are made from the kept property, rooms, room types and categories, articles, prices and stays.
         Dim hotelski = If(op.Contract = "ICloudHotel", Hotel(firma, op, ulaz), Nothing)
         If hotelski IsNot Nothing Then Return hotelski
         ' The values sent (not the ByRef ones, which come back): scalars filter a read or a delete, and a save of scalars alone keeps them.
@@ -336,7 +336,7 @@ Public Class Store
     ''' <summary>
     ''' The hotel's answers made from what was kept: the property's settings (GetHotelDefaults, from its Objekti row), the
     ''' visit window's rooms of the property, room types and categories (VM value, DM shown) and services (the articles
-    ''' priced in the hotel's warehouse); Nothing for other operations.
+    ''' priced in the hotel's warehouse), the lists of arrivals, departures and stays in house; Nothing for other operations.
     ''' </summary>
     Private Function Hotel(firma As String, op As Operacija, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
         Dim redovi = Function(porodica As String) As IEnumerable(Of DataRow)
@@ -376,6 +376,23 @@ Public Class Store
                         Dim a = redovi("Artikli").FirstOrDefault(Function(x) Convert.ToString(x("ART_SIFRA")) = Convert.ToString(c("SKC_SIFRA")))
                         If a IsNot Nothing Then t.Rows.Add(a("ART_SIFRA"), a("ART_NAZIV"), a("ART_NAZIV"), a("ART_GRUPA"), c("SKC_CIJENASA"), If(IsDBNull(c("SKC_AKTIVNO")), 1, c("SKC_AKTIVNO")), "", 0, "", 0)
                     Next
+                Case "Arrival_Departure_Dnevnik_PopulateGrid"
+                    ' The property's stays that arrive (stay's start, else the reservation's) or leave in the period, or
+                    ' for the journal ("Dnevnik") the checked-in stays that cover it.
+                    Dim ds = Kept(firma, "Posjete", False)
+                    Dim t = If(ds Is Nothing OrElse ds.Tables.Count = 0, New DataTable("Posjete"), ds.Tables(0).Clone())
+                    Dim od = CDate(ulaz("OdDatum")).Date, [do] = CDate(ulaz("DoDatum")).Date
+                    Dim dan = Function(r As DataRow, bor As String, rez As String) CDate(If(IsDBNull(r(bor)), r(rez), r(bor))).Date
+                    For Each r In redovi("Posjete").Where(Function(x) Convert.ToString(x("POSS_OBJEKATID")) = Convert.ToString(ulaz("ObjekatID")))
+                        Dim dolazak = dan(r, "POSS_ODBOR", "POSS_ODREZ"), odlazak = dan(r, "POSS_DOBOR", "POSS_DOREZ")
+                        Select Case Convert.ToString(ulaz("Posiljalac"))
+                            Case "Departure" : If odlazak < od OrElse odlazak > [do] Then Continue For
+                            Case "Dnevnik" : If Not True.Equals(r("POSS_CHECKIN")) OrElse dolazak > [do] OrElse odlazak < od Then Continue For
+                            Case Else : If dolazak < od OrElse dolazak > [do] Then Continue For
+                        End Select
+                        t.ImportRow(r)
+                    Next
+                    odgovor.Tables.Add(t)
                 Case Else
                     Return Nothing
             End Select

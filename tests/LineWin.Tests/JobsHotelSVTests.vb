@@ -328,4 +328,38 @@ Public Class JobsHotelSVTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub HotelListeGostijuShowArrivalsDeparturesAndStaysInHouseOfThePeriod()
+        Using f = Glavna()
+            Hotel(f)
+            TipoviKategorije(f)
+            SobeHotela(f)
+            ' Two walk-ins (today to tomorrow, checked in) and a reservation for the same days, made in the visit window.
+            For Each par In {({"hotCheckIn", "Ana Anic"}), ({"hotCheckIn", "Marko Maric"}), ({"hotRezervacija", ""})}
+                Dim w As PosjeteSingleWin = Nothing
+                ZatvoriPoruke(Sub() w = Otvori(Of PosjeteSingleWin)(f, f.rpHOTEL, If(par(0) = "hotCheckIn", f.hotCheckIn, f.hotRezervacija)))
+                w.txtOsobaIme.Text = par(1)
+                w.cboTip.EditValue = "DBL"
+                w.cboKat.EditValue = "LUX"
+                If par(1) <> "" Then
+                    w.gboSoba.EditValue = CType(w.gboSoba.Properties.DataSource, DataTable).Rows(0)("VM")
+                    w.gboUsluga.EditValue = "N1"
+                    w.cboDrzava.EditValue = 1
+                End If
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(w.btnSave)))
+            Next
+            Dim liste = {Tuple.Create(f.hotListaDolazaka, "Arrival", 3, 0), Tuple.Create(f.hotListaOdlazaka, "Departure", 0, 3), Tuple.Create(f.hotDnevnik, "Dnevnik", 2, 2)}
+            For Each l In liste
+                Dim a = Otvori(Of ArrivalForm)(f, f.rpHOTEL, l.Item1)
+                Assert.Equal(l.Item2, a.MyPosiljalac)
+                Assert.Equal(l.Item3, a.GView.RowCount)
+                a.cboODDatum.EditValue = Today.AddDays(1)
+                a.cboDODatum.EditValue = Today.AddDays(1)
+                Klik(a.btnPrikazi)
+                Assert.Equal(l.Item4, a.GView.RowCount)
+                a.Close()
+            Next
+        End Using
+    End Sub
+
 End Class
