@@ -111,6 +111,12 @@ Public Class Store
         If IstaPorodica.ContainsKey(porodica) Then porodica = IstaPorodica(porodica)
         ' The real-estate objects and the hotel's properties share their operations' names: kept apart.
         If op.Contract = "ICloudReal" AndAlso porodica = "Objekti" Then porodica = "RealObjekti"
+        ' The norms' screen reads each of its lists under its own name (Norme_PopulateGridVrsteRadova, _Rad, _Materijal, _Masine);
+        ' the norms themselves (Norme_PopulateGridNorme_Byte) are what Norme_Snimi keeps, of the work type sent.
+        If op.Contract = "ICloudBuild" AndAlso op.Name.StartsWith("Norme_PopulateGrid") Then
+            porodica = If(op.Name.StartsWith("Norme_PopulateGridNorme"), "Norme", "Norme" & op.Name.Substring(18))
+            If porodica = "Norme" Then ulaz("NOR_VRSTARADAID") = ulaz("currObjekat")
+        End If
         Dim firma = ulaz.Where(Function(p) p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) >= 0 AndAlso TypeOf p.Value Is String).Select(Function(p) CStr(p.Value)).FirstOrDefault()
         If firma Is Nothing Then firma = ""
         ' A read of a family's zipped bytes (Materijal_PopulateGrid_Byte) reads the family (Materijal), unless the bytes' own family is kept.

@@ -32,6 +32,9 @@ Public Class JobsHotelSVTests
                           "<tblArtikli><ART_SIFRA>P1</ART_SIFRA><ART_NAZIV>Polupansion</ART_NAZIV><ART_JM>kom</ART_JM><ART_GRUPA>1</ART_GRUPA></tblArtikli></Artikli>")
         File.WriteAllText(Path.Combine(folder, "SkladCijene_Stream.xml"), "<SkladCijene_Stream><tblSkladCijene><SKC_SKLADISTE>10</SKC_SKLADISTE><SKC_SIFRA>N1</SKC_SIFRA><SKC_CIJENASA>80</SKC_CIJENASA><SKC_AKTIVNO>1</SKC_AKTIVNO></tblSkladCijene>" &
                           "<tblSkladCijene><SKC_SKLADISTE>10</SKC_SKLADISTE><SKC_SIFRA>P1</SKC_SIFRA><SKC_CIJENASA>110</SKC_CIJENASA><SKC_AKTIVNO>1</SKC_AKTIVNO></tblSkladCijene></SkladCijene_Stream>")
+        ' The construction work types (the program reads them, it has no save of them).
+        File.WriteAllText(Path.Combine(folder, "NormeVrsteRadova.xml"), "<NormeVrsteRadova><tblVrsteRadova><VR_ID>03</VR_ID><VR_NAZIV>Zemljani radovi</VR_NAZIV></tblVrsteRadova>" &
+                          "<tblVrsteRadova><VR_ID>04</VR_ID><VR_NAZIV>Betonski radovi</VR_NAZIV></tblVrsteRadova></NormeVrsteRadova>")
         File.WriteAllText(Path.Combine(folder, "Drzave.xml"), "<Drzave><tblDrzave><DRZAVA_ID>1</DRZAVA_ID><DR_IME>Bosna i Hercegovina</DR_IME><DR_AKTIVNO>1</DR_AKTIVNO></tblDrzave></Drzave>")
         Return folder
     End Function
@@ -71,7 +74,7 @@ Public Class JobsHotelSVTests
     End Function
 
     ''' <summary>
-    ''' Opens an MDI screen from a ribbon command whose caption its group shares (SV "postavke"): the page's menu holds
+    ''' Opens an MDI screen from a ribbon command whose caption its group shares (SV "postavke", BUILD "normativi"): the page's menu holds
     ''' the group as a submenu of that text, and the command is the item of that text with no submenu of its own.
     ''' </summary>
     Private Shared Function OtvoriStavku(Of T As Form)(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As T
@@ -359,6 +362,34 @@ Public Class JobsHotelSVTests
                 Assert.Equal(l.Item4, a.GView.RowCount)
                 a.Close()
             Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BuildNormeSavesNormsUnderTheWorkTypeOfTheirCodeAndWarnsOfAMissingUnit()
+        Using f = Glavna()
+            Dim n As BuildNormeForm = Nothing
+            Assert.Equal(0, ZatvoriPoruke(Sub() n = OtvoriStavku(Of BuildNormeForm)(f, f.rpBuild, f.buildNormativi)))
+            Dim naVrstu = Sub(id As String) n.GVVrste.FocusedRowHandle = Redovi(n.GVVrste).FindIndex(Function(r) CStr(r("VR_ID")) = id)
+            Assert.Equal(2, n.GVVrste.RowCount)
+            naVrstu("03")
+            For Each par In {({"0301", "Iskop zemlje", "m3"}), ({"0302", "Nasipanje sljunka", "m3"}), ({"0401", "Beton MB30", ""})}
+                Klik(n.btnNewNorma)
+                n.txtNormaSifra.Text = par(0)
+                n.txtNormaOpis.Text = par(1)
+                n.txtNormaJM.Text = par(2)
+                Assert.Equal(If(par(2) = "", 1, 0), ZatvoriPoruke(Sub() Klik(n.btnSaveNorma)))
+            Next
+            n.txtNormaJM.Text = "m3"
+            Klik(n.btnSaveNorma)
+            n.Close()
+            Assert.Equal(0, ZatvoriPoruke(Sub() n = OtvoriStavku(Of BuildNormeForm)(f, f.rpBuild, f.buildNormativi)))
+            naVrstu("03")
+            Assert.Equal({"0301", "0302"}, Redovi(n.GVNorme).Select(Function(r) CStr(r("NOR_ID"))).OrderBy(Function(x) x))
+            naVrstu("04")
+            Dim beton = Redovi(n.GVNorme).Single()
+            Assert.Equal({"0401", "Beton MB30", "m3"}, {CStr(beton("NOR_ID")), CStr(beton("NOR_OPIS")), CStr(beton("NOR_JM"))})
+            n.Close()
         End Using
     End Sub
 
