@@ -115,6 +115,12 @@ Partial Public Class Store
         If op.Name = "Vauceri_PopulateGridSta" Then ulaz("VZ_ID") = ulaz("ZagID")
         ' The real-estate objects and the hotel's properties share their operations' names: kept apart.
         If op.Contract = "ICloudReal" AndAlso porodica = "Objekti" Then porodica = "RealObjekti"
+        ' The norms' screen reads each of its lists under its own name (Norme_PopulateGridVrsteRadova, _Rad, _Materijal, _Masine);
+        ' the norms themselves (Norme_PopulateGridNorme_Byte) are what Norme_Snimi keeps, of the work type sent.
+        If op.Contract = "ICloudBuild" AndAlso op.Name.StartsWith("Norme_PopulateGrid") Then
+            porodica = If(op.Name.StartsWith("Norme_PopulateGridNorme"), "Norme", "Norme" & op.Name.Substring(18))
+            If porodica = "Norme" Then ulaz("NOR_VRSTARADAID") = ulaz("currObjekat")
+        End If
         Dim firma = ulaz.Where(Function(p) p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) >= 0 AndAlso TypeOf p.Value Is String).Select(Function(p) CStr(p.Value)).FirstOrDefault()
         If firma Is Nothing Then firma = ""
         ' A read of a family's zipped bytes (Materijal_PopulateGrid_Byte) reads the family (Materijal), unless the bytes' own family is kept.
@@ -186,6 +192,9 @@ Partial Public Class Store
         If op.Name = "PopulateGridUlazneFaktureZag" OrElse op.Name = "UF_Load" Then Return New Dictionary(Of String, Object) From {{"", Napravi(op.ReturnType, "Result", UlazneFakture(firma, op.Name = "UF_Load", ulaz), vrsta, Nothing)}, {"sMessage", ""}}
         ' A service invoice's print data (PrintFaktura_FU): its kept header and lines, one row a line, under the names the report reads.
         If op.Name = "PrintFaktura_FU" Then Return New Dictionary(Of String, Object) From {{"", IspisFakture(firma, CInt(ulaz("FazID")))}}
+        ' The hotel's settings, the visit window's lookups and the guest lists are made from the kept property, rooms, room types and categories, articles, prices and stays.
+        Dim hotelski = If(op.Contract = "ICloudHotel", Hotel(firma, op, ulaz), Nothing)
+        If hotelski IsNot Nothing Then Return hotelski
         ' The values sent (not the ByRef ones, which come back): scalars filter a read or a delete, and a save of scalars alone keeps them.
         Dim povratni = op.Params.Where(Function(p) p.IsByRef).Select(Function(p) p.Name).ToList()
         Dim skalari = ulaz.Where(Function(p) Not povratni.Contains(p.Key) AndAlso p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) < 0 AndAlso p.Value IsNot Nothing AndAlso (TypeOf p.Value Is String OrElse p.Value.GetType().IsPrimitive OrElse TypeOf p.Value Is Decimal OrElse TypeOf p.Value Is Guid)).ToList()
@@ -230,6 +239,10 @@ Partial Public Class Store
                 For Each p In ulaz.Where(Function(x) skalari.Contains(x) OrElse (TypeOf x.Value Is Date AndAlso Not povratni.Contains(x.Key))).Where(Function(x) Not TypeOf x.Value Is Boolean)
                     red.Columns.Add(p.Key, p.Value.GetType())
                 Next
+                ' The row's own id (a value named ID, else one named after the family: TipID of TipVozila_Snimi) is its key,
+                ' wherever it is sent (Sobe_Snimi and TipVozila_Snimi send it after their parent's id).
+                Dim vlastiti = red.Columns.Cast(Of DataColumn)().OrderBy(Function(c) c.ColumnName <> "ID").FirstOrDefault(Function(c) c.ColumnName = "ID" OrElse (c.ColumnName.Length > 2 AndAlso c.ColumnName.EndsWith("ID") AndAlso porodica.StartsWith(c.ColumnName.Substring(0, c.ColumnName.Length - 2), StringComparison.OrdinalIgnoreCase)))
+                If vlastiti IsNot Nothing Then vlastiti.SetOrdinal(0)
                 ' A date left empty comes as the least date: kept as no value.
                 Dim vrijednosti = red.Columns.Cast(Of DataColumn)().Select(Function(c) If(Date.MinValue.Equals(ulaz(c.ColumnName)), DBNull.Value, ulaz(c.ColumnName))).ToArray()
                 ' A family whose table the seed names keeps the values in that table's columns, in the order sent,
@@ -299,6 +312,12 @@ Partial Public Class Store
                 End If
             End If
             Dim pogled = NapraviPogled(Kept(firma, porodica, False), porodica, If(vrsta = VrstaOperacije.Citanje, filteri, New List(Of KeyValuePair(Of String, Object))), Kljuc(Kept(firma, porodica, False), poKljucu))
+            ' The makes' list (MarkeVozila_PopulateGrid) gives with them the types and models, which their own saves keep apart.
+            If op.Name = "MarkeVozila_PopulateGrid" Then
+                For Each p In {"TipVozila", "ModelVozila"}.Select(Function(x) Kept(firma, x, False)).Where(Function(x) x IsNot Nothing)
+                    pogled.Merge(p)
+                Next
+            End If
             If op.ReturnType IsNot Nothing Then izlaz("") = Napravi(op.ReturnType, "Result", pogled, vrsta, id)
             For Each p In op.Params.Where(Function(x) x.IsByRef)
                 izlaz(p.Name) = Napravi(p.Type, p.Name, pogled, vrsta, id, ulaz(p.Name))
@@ -542,6 +561,77 @@ Partial Public Class Store
         Dim odgovor As New DataSet("Izvjestaji1")
         odgovor.Tables.Add(t)
         Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
+    End Function
+
+    ''' <summary>
+    ''' The hotel's answers made from what was kept: the property's settings (GetHotelDefaults, from its Objekti row), the
+    ''' visit window's rooms of the property, room types and categories (VM value, DM shown) and services (the articles
+    ''' priced in the hotel's warehouse), the lists of arrivals, departures and stays in house; Nothing for other operations.
+    ''' </summary>
+    Private Function Hotel(firma As String, op As Operacija, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        Dim redovi = Function(porodica As String) As IEnumerable(Of DataRow)
+                         Dim ds = Kept(firma, porodica, False)
+                         Return If(ds Is Nothing OrElse ds.Tables.Count = 0, New DataRow() {}, ds.Tables(0).Rows.Cast(Of DataRow)().ToArray())
+                     End Function
+        Dim tabela = Function(ds As DataSet, ime As String, kolone As String()) As DataTable
+                         Dim t = ds.Tables.Add(ime)
+                         For Each k In kolone
+                             t.Columns.Add(k, If((k = "VM" AndAlso ime = "Sobe") OrElse {"SKC_AKTIVNO", "TIPFLAG", "KATFLAG"}.Contains(k), GetType(Integer), If(k = "SKC_CIJENASA", GetType(Decimal), GetType(String))))
+                         Next
+                         Return t
+                     End Function
+        Dim odgovor As New DataSet(op.Name)
+        SyncLock _lock
+            Select Case op.Name
+                Case "GetHotelDefaults"
+                    Dim t = tabela(odgovor, "HotelDefaults", {"OBJEKATID", "OB_NAZIV", "SKLADISTEID", "SKLADISTEMINIID", "START", "END"})
+                    For Each r In redovi("Objekti").Where(Function(x) Convert.ToString(x("OBJ_ID")) = Convert.ToString(ulaz("ObjekatID")))
+                        t.Rows.Add(r("OBJ_ID"), r("OBJ_NAZIV"), r("OBJ_SKLADISTE"), r("OBJ_SKLADISTEMINI"), r("OBJ_START"), r("OBJ_END"))
+                    Next
+                Case "Posjete_PopulateRepositorySobe"
+                    Dim t = tabela(odgovor, "Sobe", {"VM", "DM", "SOB_TIPID", "SOB_KATEGORIJAID"})
+                    For Each r In redovi("Sobe").Where(Function(x) Convert.ToString(x("ObjekatID")) = Convert.ToString(ulaz("ObjekatID")))
+                        t.Rows.Add(r("ID"), r("Broj"), r("Tip"), r("Kat"))
+                    Next
+                Case "Posjete_PopulateRepositoryTipKat"
+                    For Each porodica In {"TipoviSoba", "KategorijeSoba"}
+                        Dim t = tabela(odgovor, porodica, {"VM", "DM"})
+                        For Each r In redovi(porodica)
+                            t.Rows.Add(r(0), r(1))
+                        Next
+                    Next
+                Case "Posjete_PopulateRepositoryUsluge"
+                    Dim t = tabela(odgovor, "Usluge", {"VM", "DM", "NAZIV", "GRUPA", "SKC_CIJENASA", "SKC_AKTIVNO", "TIPNIZ", "TIPFLAG", "KATNIZ", "KATFLAG"})
+                    For Each c In redovi("SkladCijene_Stream").Where(Function(x) Convert.ToString(x("SKC_SKLADISTE")) = Convert.ToString(ulaz("SkladID")))
+                        Dim a = redovi("Artikli").FirstOrDefault(Function(x) Convert.ToString(x("ART_SIFRA")) = Convert.ToString(c("SKC_SIFRA")))
+                        If a IsNot Nothing Then t.Rows.Add(a("ART_SIFRA"), a("ART_NAZIV"), a("ART_NAZIV"), a("ART_GRUPA"), c("SKC_CIJENASA"), If(IsDBNull(c("SKC_AKTIVNO")), 1, c("SKC_AKTIVNO")), "", 0, "", 0)
+                    Next
+                Case "Arrival_Departure_Dnevnik_PopulateGrid"
+                    ' The property's stays that arrive (stay's start, else the reservation's) or leave in the period, or
+                    ' for the journal ("Dnevnik") the checked-in stays that cover it.
+                    Dim ds = Kept(firma, "Posjete", False)
+                    Dim t = If(ds Is Nothing OrElse ds.Tables.Count = 0, New DataTable("Posjete"), ds.Tables(0).Clone())
+                    Dim od = CDate(ulaz("OdDatum")).Date, [do] = CDate(ulaz("DoDatum")).Date
+                    Dim dan = Function(r As DataRow, bor As String, rez As String) CDate(If(IsDBNull(r(bor)), r(rez), r(bor))).Date
+                    For Each r In redovi("Posjete").Where(Function(x) Convert.ToString(x("POSS_OBJEKATID")) = Convert.ToString(ulaz("ObjekatID")))
+                        Dim dolazak = dan(r, "POSS_ODBOR", "POSS_ODREZ"), odlazak = dan(r, "POSS_DOBOR", "POSS_DOREZ")
+                        Select Case Convert.ToString(ulaz("Posiljalac"))
+                            Case "Departure" : If odlazak < od OrElse odlazak > [do] Then Continue For
+                            Case "Dnevnik" : If Not True.Equals(r("POSS_CHECKIN")) OrElse dolazak > [do] OrElse odlazak < od Then Continue For
+                            Case Else : If dolazak < od OrElse dolazak > [do] Then Continue For
+                        End Select
+                        t.ImportRow(r)
+                    Next
+                    odgovor.Tables.Add(t)
+                Case Else
+                    Return Nothing
+            End Select
+        End SyncLock
+        Dim izlaz As New Dictionary(Of String, Object) From {{"", odgovor}}
+        For Each p In op.Params.Where(Function(x) x.IsByRef)
+            izlaz(p.Name) = ""
+        Next
+        Return izlaz
     End Function
 
     Private Shared Function Pristaje(v As Object, t As Type) As Boolean
