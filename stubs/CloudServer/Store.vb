@@ -220,6 +220,22 @@ Partial Public Class Store
             End SyncLock
             Return New Dictionary(Of String, Object) From {{"", (broj + 1).ToString("000000")}}
         End If
+        ' Another document's new number (DajMiNoviBrojDokumenta; the supplier orders' of every warehouse,
+        ' DajMiNoviBrojDokumentaNarudzbaDob): one more than the largest kept for the (warehouse,) kind and year.
+        If op.Name = "DajMiNoviBrojDokumenta" OrElse op.Name = "DajMiNoviBrojDokumentaNarudzbaDob" Then
+            Dim broj As Integer = 0
+            SyncLock _lock
+                Dim ds = Kept(firma, "Robno", False)
+                If ds IsNot Nothing AndAlso ds.Tables.Contains("tblRMZag") Then
+                    For Each r As DataRow In ds.Tables("tblRMZag").Rows
+                        Dim n As Integer
+                        If (Not ulaz.ContainsKey("skladiste") OrElse Convert.ToString(r("RMZ_SKLADISTE")) = Convert.ToString(ulaz("skladiste"))) AndAlso Convert.ToString(r("RMZ_VD")) = Convert.ToString(ulaz("VD")) AndAlso
+                           Not IsDBNull(r("RMZ_DATDOK")) AndAlso CDate(r("RMZ_DATDOK")).Year = CInt(ulaz("godinaDokumenta")) AndAlso Integer.TryParse(Convert.ToString(r("RMZ_DOK")), n) Then broj = Math.Max(broj, n)
+                    Next
+                End If
+            End SyncLock
+            Return New Dictionary(Of String, Object) From {{"", (broj + 1).ToString("000000")}}
+        End If
         Dim izlaz As New Dictionary(Of String, Object)
         SyncLock _lock
             Dim id As Object = Nothing

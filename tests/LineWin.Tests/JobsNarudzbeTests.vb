@@ -23,7 +23,7 @@ Public Class JobsNarudzbeTests
         server.Stop()
     End Sub
 
-    ' What the invoices start from and the program has no save of (SkladForm only lists the warehouses): a
+    ' What the orders start from and the program has no save of (SkladForm only lists the warehouses): a
     ' wholesale (1), a retail (2) and a production (3) warehouse with the signed-in user's right on each, the
     ' company's record (its currency), the tariff and a unit; written as the server's seed (rows only).
     Private Shared Function Podaci() As String
@@ -49,6 +49,8 @@ Public Class JobsNarudzbeTests
         pisi("SkladCijene_Stream", "tblSkladCijene", {"SKC_SKLADISTE", "SKC_SIFRA", "SKC_NC", "SKC_CIJENABEZ", "SKC_CIJENASA", "SKC_AKTIVNO"},
              {New Object() {1, "A1", "8", "10", "11.70", "true"}, New Object() {1, "A2", "4", "5", "5.85", "true"}, New Object() {2, "A1", "8", "10", "11.70", "true"}, New Object() {3, "A1", "8", "10", "11.70", "true"}})
         pisi("Tarife", "tblTarife", {"TAR_BROJ", "TAR_NAZIV", "TAR_POSTO", "TAR_Aktivno"}, {New Object() {"E", "PDV 17%", 17, 1}})
+        ' Two ways of payment (the order's header names one).
+        pisi("NaciniPlacanja", "tblNaciniPlacanja", {"NP_ID", "NP_NAZIV", "NP_AKTIVNO"}, {New Object() {1, "Gotovina", 1}, New Object() {2, "Virman", 1}})
         pisi("MojaFirma", "tblMojaFirma", {"FirmaIme", "DomVal", "RTF", "FakturaText", "PredracunText"}, {New Object() {"Demo d.o.o.", "BAM", "", "0", "0"}})
         Return folder
     End Function
@@ -60,6 +62,7 @@ Public Class JobsNarudzbeTests
         classSklad.QueueSkladUserRights(1)
         classCjenovnik.QueueSkladCijene_Stream(1)
         classObrJed.QueueObrJed(1)
+        classNaciniPlacanja.QueueNaciniPlacanja(1)
         classDrzaveKantoniOpcine.QueueDrzave(1)
         classDrzaveKantoniOpcine.QueueKantoni(1)
         classDrzaveKantoniOpcine.QueueGradovi(1)
@@ -135,7 +138,7 @@ Public Class JobsNarudzbeTests
         Dim nar = Otvori(Of RMNarudzbeKupacaForm)(f, strana, komanda)
         Dim h = nar.Handle
         Ucitana(nar)
-        Assert.True(SacekajDok(Function() nar.GCZag.DataSource IsNot Nothing))
+        Assert.True(SacekajDok(Function() nar.GCZag.DataSource IsNot Nothing AndAlso nar.cboNacinPlacanja.Properties.Items.Count > 0))
         Return nar
     End Function
 
