@@ -37,9 +37,15 @@ Partial Public Class NarudzbeDobavForm
         End If
     End Sub
 
-    ''' <summary>The combos Load fills: the delivery statuses (the only list of this screen that nothing else fills).</summary>
+    ''' <summary>The combos Load fills: the delivery statuses, the header's warehouses (of the page's kind) and currencies.</summary>
     Private Sub PopulateComboBoxova()
         PopulateCboStatusIsporuke()
+        LookUpSkladista.Properties.DataSource = classSklad.PopulateLookupSklad(_vrstaSkladista, -1)
+        LookUpSkladista.Properties.ValueMember = "SKL_ID"
+        LookUpSkladista.Properties.DisplayMember = "SKL_NAZIV"
+        LookUpValuta.Properties.DataSource = classKursnaLista.PopulateLookUpValuta
+        LookUpValuta.Properties.ValueMember = "VALUTA"
+        LookUpValuta.Properties.DisplayMember = "DISPLAY"
     End Sub
 
     ''' <summary>

@@ -181,4 +181,99 @@ Public Class JobsNarudzbeTests
         End Using
     End Sub
 
+    ' The other pages' customer-order items open the same screen on their page's warehouses (retail 2, production 3)
+    ' and titled for their page.
+    <Fact>
+    Public Sub EachPagesCustomerOrderItemOpensItsPagesWarehouse()
+        Sifre()
+        Dim staro = GL_PRO
+        GL_PRO = 1
+        Try
+            Using f As New MainForm
+                Dim h = f.Handle
+                For Each par In {Tuple.Create(CObj(f.rpVP), CObj(f.btnVPNarudzbeKupaca), "1", LR(78) & "-" & LR(73)), Tuple.Create(CObj(f.rpMP), CObj(f.btnMPNarudzbeKupaca), "2", LR(78) & "-" & LR(86)),
+                                 Tuple.Create(CObj(f.rpPRO), CObj(f.btnPRONarudzbeKupaca), "3", LR(78) & "-" & LR(88))}
+                    Dim nar = Kupaca(f, par.Item1, par.Item2)
+                    Assert.Equal(par.Item3, nar.TLV.FocusedNode.GetDisplayText(nar.tlvSKL_ID))
+                    Assert.Equal(par.Item4, nar.Text)
+                    ZatvoriPoruke(Sub() nar.Close())
+                Next
+            End Using
+        Finally
+            GL_PRO = staro
+        End Try
+    End Sub
+
+    Private Shared Function Dobavljaca(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As NarudzbeDobavForm
+        Dim nar = Otvori(Of NarudzbeDobavForm)(f, strana, komanda)
+        Dim h = nar.Handle
+        Ucitana(nar)
+        Assert.True(SacekajDok(Function() nar.GCZag.DataSource IsNot Nothing))
+        Return nar
+    End Function
+
+    ' A supplier order from the VP page: the new order gets the first number, a header without supplier is refused,
+    ' the header with the supplier and the page's warehouse is saved, two lines (A1 x 4, A2 x 6 ordered) are saved; a
+    ' new screen reads the header and the lines back.
+    <Fact>
+    Public Sub SupplierOrderSavesAHeaderAndTwoLinesAndReadsThemBack()
+        Sifre()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim nar = Dobavljaca(f, f.rpVP, f.btnVPNaruzbeDobavljaca)
+            Klik(nar.btnNovoZaglavlje)
+            Assert.Equal("000001", nar.txtBroj.Text)
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(nar.btnSnimiZag)))
+            Assert.Equal(0, nar.GVZag.RowCount)
+            Unesi(nar.txtDobavljac, "K1")
+            nar.LookUpSkladista.EditValue = 1
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(nar.btnSnimiZag)))
+            Assert.True(SacekajDok(Function() nar.GVZag.RowCount = 1 AndAlso CInt(nar.GVZag.GetFocusedRowCellValue(nar.colRMZ_ID)) > 0))
+            For Each s In {({"A1", 4D}), ({"A2", 6D})}
+                Klik(nar.btnNovaStavka)
+                Assert.True(Unesi(nar.txtSifra, CStr(s(0))))
+                nar.ceKolicina.EditValue = s(1)
+                Unesi(nar.ceKolicina, CStr(s(1)))
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(nar.btnSnimiSta)))
+            Next
+            Assert.True(SacekajDok(Function() nar.GVSta.RowCount = 2 AndAlso Enumerable.Range(0, 2).All(Function(i) CInt(nar.GVSta.GetRowCellValue(i, nar.colRMS_ID)) > 0)))
+            ZatvoriPoruke(Sub() nar.Close())
+        End Using
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim nar = Dobavljaca(f, f.rpVP, f.btnVPNaruzbeDobavljaca)
+            Assert.True(SacekajDok(Function() nar.GVZag.RowCount = 1))
+            Assert.Equal("K1", nar.GVZag.GetFocusedRowCellValue(nar.colRMZ_PARTNER))
+            Assert.Equal(1, CInt(nar.GVZag.GetFocusedRowCellValue(nar.colRMZ_SKLADISTE)))
+            Assert.True(SacekajDok(Function() nar.GVSta.RowCount = 2))
+            Dim stavke = Enumerable.Range(0, 2).OrderBy(Function(i) CStr(nar.GVSta.GetRowCellValue(i, nar.colRMS_SIFRA))).ToList()
+            Assert.Equal({"A1", "A2"}, stavke.Select(Function(i) CStr(nar.GVSta.GetRowCellValue(i, nar.colRMS_SIFRA))).ToArray())
+            Assert.Equal({4D, 6D}, stavke.Select(Function(i) CDec(nar.GVSta.GetRowCellValue(i, nar.colRMS_POS_UDIOZAVODA))).ToArray())
+            ZatvoriPoruke(Sub() nar.Close())
+        End Using
+    End Sub
+
+    ' The supplier-order items of the VP, MP and PRO pages open the same screen; the page's kind of warehouse sets
+    ' which warehouses the header offers (wholesale 1, retail 2, production 3).
+    <Fact>
+    Public Sub EachPagesSupplierOrderItemOffersItsPagesWarehouses()
+        Sifre()
+        Dim staro = GL_PRO
+        GL_PRO = 1
+        Try
+            Using f As New MainForm
+                Dim h = f.Handle
+                For Each par In {Tuple.Create(CObj(f.rpVP), CObj(f.btnVPNaruzbeDobavljaca), 1), Tuple.Create(CObj(f.rpMP), CObj(f.btnMPNaruzbeDobavljaca), 2),
+                                 Tuple.Create(CObj(f.rpPRO), CObj(f.btnPRONarudzbeDobavljaca), 3)}
+                    Dim nar = Dobavljaca(f, par.Item1, par.Item2)
+                    Dim skladista = CType(nar.LookUpSkladista.Properties.DataSource, DataTable)
+                    Assert.Equal({par.Item3}, skladista.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("SKL_ID"))).ToArray())
+                    ZatvoriPoruke(Sub() nar.Close())
+                Next
+            End Using
+        Finally
+            GL_PRO = staro
+        End Try
+    End Sub
+
 End Class
