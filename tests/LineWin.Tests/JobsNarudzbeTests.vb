@@ -142,8 +142,8 @@ Public Class JobsNarudzbeTests
         Return nar
     End Function
 
-    ' A customer order from the VP page: a header without buyer is refused, the header with the buyer is saved, two
-    ' lines (A1 x 2, A2 x 3) are saved; a new screen reads the header and the lines back.
+    ' A customer order from the VP page: a header without buyer is refused, the header with the buyer is saved, a line
+    ' without article is refused, two lines (A1 x 2, A2 x 3) are saved; a new screen reads the header and the lines back.
     <Fact>
     Public Sub CustomerOrderSavesAHeaderAndTwoLinesAndReadsThemBack()
         Sifre()
@@ -158,6 +158,9 @@ Public Class JobsNarudzbeTests
             Unesi(nar.txtKupac, "K1")
             Assert.Equal(0, ZatvoriPoruke(Sub() Klik(nar.btnSnimiZag)))
             Assert.True(SacekajDok(Function() nar.GVZag.RowCount = 1 AndAlso CInt(nar.GVZag.GetFocusedRowCellValue(nar.colRMZ_ID)) > 0))
+            ' A line without article is refused.
+            Klik(nar.btnNovaStavka)
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(nar.btnSnimiSta)))
             For Each s In {({"A1", 2D}), ({"A2", 3D})}
                 Klik(nar.btnNovaStavka)
                 Assert.True(Unesi(nar.txtSifra, CStr(s(0))))
@@ -213,7 +216,7 @@ Public Class JobsNarudzbeTests
     End Function
 
     ' A supplier order from the VP page: the new order gets the first number, a header without supplier is refused,
-    ' the header with the supplier and the page's warehouse is saved, two lines (A1 x 4, A2 x 6 ordered) are saved; a
+    ' the header with the supplier and the page's warehouse is saved, a line without article is refused, two lines (A1 x 4, A2 x 6 ordered) are saved; a
     ' new screen reads the header and the lines back.
     <Fact>
     Public Sub SupplierOrderSavesAHeaderAndTwoLinesAndReadsThemBack()
@@ -229,6 +232,9 @@ Public Class JobsNarudzbeTests
             nar.LookUpSkladista.EditValue = 1
             Assert.Equal(0, ZatvoriPoruke(Sub() Klik(nar.btnSnimiZag)))
             Assert.True(SacekajDok(Function() nar.GVZag.RowCount = 1 AndAlso CInt(nar.GVZag.GetFocusedRowCellValue(nar.colRMZ_ID)) > 0))
+            ' A line without article is refused.
+            Klik(nar.btnNovaStavka)
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(nar.btnSnimiSta)))
             For Each s In {({"A1", 4D}), ({"A2", 6D})}
                 Klik(nar.btnNovaStavka)
                 Assert.True(Unesi(nar.txtSifra, CStr(s(0))))
