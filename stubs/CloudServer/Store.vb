@@ -186,6 +186,22 @@ Partial Public Class Store
         If op.Name = "PopulateGridUlazneFaktureZag" OrElse op.Name = "UF_Load" Then Return New Dictionary(Of String, Object) From {{"", Napravi(op.ReturnType, "Result", UlazneFakture(firma, op.Name = "UF_Load", ulaz), vrsta, Nothing)}, {"sMessage", ""}}
         ' A service invoice's print data (PrintFaktura_FU): its kept header and lines, one row a line, under the names the report reads.
         If op.Name = "PrintFaktura_FU" Then Return New Dictionary(Of String, Object) From {{"", IspisFakture(firma, CInt(ulaz("FazID")))}}
+        ' A customer order's print data (PrintNarudzba): as an invoice's, the quantity and amounts from the order lines' ULAZ columns.
+        If op.Name = "PrintNarudzba" Then
+            Dim ispis = IspisFakture(firma, CInt(ulaz("FazID")))
+            SyncLock _lock
+                Dim stavke = RobnaTabela(Kept(firma, "Robno", True), "tblRMSta").Select("RMZ_ID = " & CInt(ulaz("FazID")))
+                Dim zaglavlje = RobnaTabela(Kept(firma, "Robno", True), "tblRMZag").Select("RMZ_ID = " & CInt(ulaz("FazID")))
+                For i = 0 To ispis.Tables("Faktura").Rows.Count - 1
+                    ' The way of payment: the number the order's header keeps (RMZ_POS_STOL).
+                    ispis.Tables("Faktura").Rows(i)("NACINPLACANJA") = zaglavlje(0)("RMZ_POS_STOL")
+                    For Each k In {({"KOL", "RMS_ULAZ"}), ({"OSNOVICA", "RMS_ULAZVPV"}), ({"IZNOSBEZ", "RMS_ULAZVPV"}), ({"IZNOSSA", "RMS_ULAZMPV"})}
+                        ispis.Tables("Faktura").Rows(i)(k(0)) = If(IsDBNull(stavke(i)(k(1))), 0D, stavke(i)(k(1)))
+                    Next
+                Next
+            End SyncLock
+            Return New Dictionary(Of String, Object) From {{"", ispis}}
+        End If
         ' The values sent (not the ByRef ones, which come back): scalars filter a read or a delete, and a save of scalars alone keeps them.
         Dim povratni = op.Params.Where(Function(p) p.IsByRef).Select(Function(p) p.Name).ToList()
         Dim skalari = ulaz.Where(Function(p) Not povratni.Contains(p.Key) AndAlso p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) < 0 AndAlso p.Value IsNot Nothing AndAlso (TypeOf p.Value Is String OrElse p.Value.GetType().IsPrimitive OrElse TypeOf p.Value Is Decimal OrElse TypeOf p.Value Is Guid)).ToList()

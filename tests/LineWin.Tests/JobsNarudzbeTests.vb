@@ -143,7 +143,7 @@ Public Class JobsNarudzbeTests
     End Function
 
     ' A customer order from the VP page: a header without buyer is refused, the header with the buyer is saved, a line
-    ' without article is refused, two lines (A1 x 2, A2 x 3) are saved; a new screen reads the header and the lines back.
+    ' without article is refused, two lines (A1 x 2, A2 x 3) are saved; a new screen reads the header and the lines back and prints the order.
     <Fact>
     Public Sub CustomerOrderSavesAHeaderAndTwoLinesAndReadsThemBack()
         Sifre()
@@ -180,6 +180,11 @@ Public Class JobsNarudzbeTests
             Dim stavke = Enumerable.Range(0, 2).OrderBy(Function(i) CStr(nar.GVSta.GetRowCellValue(i, nar.colRMS_SIFRA))).ToList()
             Assert.Equal({"A1", "A2"}, stavke.Select(Function(i) CStr(nar.GVSta.GetRowCellValue(i, nar.colRMS_SIFRA))).ToArray())
             Assert.Equal({2D, 3D}, stavke.Select(Function(i) CDec(nar.GVSta.GetRowCellValue(i, nar.colRMS_ULAZ))).ToArray())
+            ' The print: the order's report in a preview.
+            Dim prije = Application.OpenForms.Count
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(nar.btnPrint)))
+            Assert.Equal(prije + 1, Application.OpenForms.Count)
+            Application.OpenForms.Cast(Of Form)().Last().Close()
             ZatvoriPoruke(Sub() nar.Close())
         End Using
     End Sub
