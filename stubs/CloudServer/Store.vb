@@ -202,6 +202,36 @@ Partial Public Class Store
             End SyncLock
             Return New Dictionary(Of String, Object) From {{"", ispis}}
         End If
+        ' A supplier order's print data (PrintNarudzbaDOB): its kept lines, each with its header's values and the supplier's card (P_...).
+        If op.Name = "PrintNarudzbaDOB" Then
+            Dim ispis As New DataSet("RMIzvjestaji1")
+            SyncLock _lock
+                Dim robno = Kept(firma, "Robno", True)
+                Dim t = RobnaTabela(robno, "tblRMSta").Clone()
+                Dim z = RobnaTabela(robno, "tblRMZag").Select("RMZ_ID = " & CInt(ulaz("ZagID"))).FirstOrDefault()
+                Dim partneri = Kept(firma, "Partneri", False)
+                Dim p = If(z Is Nothing OrElse partneri Is Nothing OrElse partneri.Tables.Count = 0, Nothing, partneri.Tables(0).Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("P_SIFRA")) = Convert.ToString(z("RMZ_PARTNER"))))
+                For Each izvor In {If(z Is Nothing, Nothing, z.Table), If(p Is Nothing, Nothing, p.Table)}.Where(Function(x) x IsNot Nothing)
+                    For Each c As DataColumn In izvor.Columns
+                        If Not t.Columns.Contains(c.ColumnName) Then t.Columns.Add(c.ColumnName, c.DataType)
+                    Next
+                Next
+                For Each k In {"PARTNERGRAD", "P_NAZIV", "P_ULICA", "P_ZIP", "P_TEL", "P_FAX", "P_JIB"}.Where(Function(x) Not t.Columns.Contains(x))
+                    t.Columns.Add(k)
+                Next
+                For Each s In RobnaTabela(robno, "tblRMSta").Select("RMZ_ID = " & CInt(ulaz("ZagID")))
+                    Dim red = t.NewRow()
+                    For Each izvor In {z, p, s}.Where(Function(x) x IsNot Nothing)
+                        For Each c As DataColumn In izvor.Table.Columns
+                            red(c.ColumnName) = izvor(c)
+                        Next
+                    Next
+                    t.Rows.Add(red)
+                Next
+                ispis.Tables.Add(t)
+            End SyncLock
+            Return New Dictionary(Of String, Object) From {{"", ispis}, {"sMessage", ""}}
+        End If
         ' The values sent (not the ByRef ones, which come back): scalars filter a read or a delete, and a save of scalars alone keeps them.
         Dim povratni = op.Params.Where(Function(p) p.IsByRef).Select(Function(p) p.Name).ToList()
         Dim skalari = ulaz.Where(Function(p) Not povratni.Contains(p.Key) AndAlso p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) < 0 AndAlso p.Value IsNot Nothing AndAlso (TypeOf p.Value Is String OrElse p.Value.GetType().IsPrimitive OrElse TypeOf p.Value Is Decimal OrElse TypeOf p.Value Is Guid)).ToList()

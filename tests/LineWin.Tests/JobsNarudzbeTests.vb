@@ -222,7 +222,7 @@ Public Class JobsNarudzbeTests
 
     ' A supplier order from the VP page: the new order gets the first number, a header without supplier is refused,
     ' the header with the supplier and the page's warehouse is saved, a line without article is refused, two lines (A1 x 4, A2 x 6 ordered) are saved; a
-    ' new screen reads the header and the lines back.
+    ' new screen reads the header and the lines back and prints the order.
     <Fact>
     Public Sub SupplierOrderSavesAHeaderAndTwoLinesAndReadsThemBack()
         Sifre()
@@ -260,6 +260,11 @@ Public Class JobsNarudzbeTests
             Dim stavke = Enumerable.Range(0, 2).OrderBy(Function(i) CStr(nar.GVSta.GetRowCellValue(i, nar.colRMS_SIFRA))).ToList()
             Assert.Equal({"A1", "A2"}, stavke.Select(Function(i) CStr(nar.GVSta.GetRowCellValue(i, nar.colRMS_SIFRA))).ToArray())
             Assert.Equal({4D, 6D}, stavke.Select(Function(i) CDec(nar.GVSta.GetRowCellValue(i, nar.colRMS_POS_UDIOZAVODA))).ToArray())
+            ' The print: the order's report in a preview.
+            Dim prije = Application.OpenForms.Count
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(nar.btnPrint)))
+            Assert.Equal(prije + 1, Application.OpenForms.Count)
+            Application.OpenForms.Cast(Of Form)().Last().Close()
             ZatvoriPoruke(Sub() nar.Close())
         End Using
     End Sub
