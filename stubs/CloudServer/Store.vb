@@ -195,6 +195,52 @@ Partial Public Class Store
         ' The hotel's settings, the visit window's lookups and the guest lists are made from the kept property, rooms, room types and categories, articles, prices and stays.
         Dim hotelski = If(op.Contract = "ICloudHotel", Hotel(firma, op, ulaz), Nothing)
         If hotelski IsNot Nothing Then Return hotelski
+        ' A customer order's print data (PrintNarudzba): as an invoice's, the quantity and amounts from the order lines' ULAZ columns.
+        If op.Name = "PrintNarudzba" Then
+            Dim ispis = IspisFakture(firma, CInt(ulaz("FazID")))
+            SyncLock _lock
+                Dim stavke = RobnaTabela(Kept(firma, "Robno", True), "tblRMSta").Select("RMZ_ID = " & CInt(ulaz("FazID")))
+                Dim zaglavlje = RobnaTabela(Kept(firma, "Robno", True), "tblRMZag").Select("RMZ_ID = " & CInt(ulaz("FazID")))
+                For i = 0 To ispis.Tables("Faktura").Rows.Count - 1
+                    ' The way of payment: the number the order's header keeps (RMZ_POS_STOL).
+                    ispis.Tables("Faktura").Rows(i)("NACINPLACANJA") = zaglavlje(0)("RMZ_POS_STOL")
+                    For Each k In {({"KOL", "RMS_ULAZ"}), ({"OSNOVICA", "RMS_ULAZVPV"}), ({"IZNOSBEZ", "RMS_ULAZVPV"}), ({"IZNOSSA", "RMS_ULAZMPV"})}
+                        ispis.Tables("Faktura").Rows(i)(k(0)) = If(IsDBNull(stavke(i)(k(1))), 0D, stavke(i)(k(1)))
+                    Next
+                Next
+            End SyncLock
+            Return New Dictionary(Of String, Object) From {{"", ispis}}
+        End If
+        ' A supplier order's print data (PrintNarudzbaDOB): its kept lines, each with its header's values and the supplier's card (P_...).
+        If op.Name = "PrintNarudzbaDOB" Then
+            Dim ispis As New DataSet("RMIzvjestaji1")
+            SyncLock _lock
+                Dim robno = Kept(firma, "Robno", True)
+                Dim t = RobnaTabela(robno, "tblRMSta").Clone()
+                Dim z = RobnaTabela(robno, "tblRMZag").Select("RMZ_ID = " & CInt(ulaz("ZagID"))).FirstOrDefault()
+                Dim partneri = Kept(firma, "Partneri", False)
+                Dim p = If(z Is Nothing OrElse partneri Is Nothing OrElse partneri.Tables.Count = 0, Nothing, partneri.Tables(0).Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("P_SIFRA")) = Convert.ToString(z("RMZ_PARTNER"))))
+                For Each izvor In {If(z Is Nothing, Nothing, z.Table), If(p Is Nothing, Nothing, p.Table)}.Where(Function(x) x IsNot Nothing)
+                    For Each c As DataColumn In izvor.Columns
+                        If Not t.Columns.Contains(c.ColumnName) Then t.Columns.Add(c.ColumnName, c.DataType)
+                    Next
+                Next
+                For Each k In {"PARTNERGRAD", "P_NAZIV", "P_ULICA", "P_ZIP", "P_TEL", "P_FAX", "P_JIB"}.Where(Function(x) Not t.Columns.Contains(x))
+                    t.Columns.Add(k)
+                Next
+                For Each s In RobnaTabela(robno, "tblRMSta").Select("RMZ_ID = " & CInt(ulaz("ZagID")))
+                    Dim red = t.NewRow()
+                    For Each izvor In {z, p, s}.Where(Function(x) x IsNot Nothing)
+                        For Each c As DataColumn In izvor.Table.Columns
+                            red(c.ColumnName) = izvor(c)
+                        Next
+                    Next
+                    t.Rows.Add(red)
+                Next
+                ispis.Tables.Add(t)
+            End SyncLock
+            Return New Dictionary(Of String, Object) From {{"", ispis}, {"sMessage", ""}}
+        End If
         ' The values sent (not the ByRef ones, which come back): scalars filter a read or a delete, and a save of scalars alone keeps them.
         Dim povratni = op.Params.Where(Function(p) p.IsByRef).Select(Function(p) p.Name).ToList()
         Dim skalari = ulaz.Where(Function(p) Not povratni.Contains(p.Key) AndAlso p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) < 0 AndAlso p.Value IsNot Nothing AndAlso (TypeOf p.Value Is String OrElse p.Value.GetType().IsPrimitive OrElse TypeOf p.Value Is Decimal OrElse TypeOf p.Value Is Guid)).ToList()
@@ -223,6 +269,22 @@ Partial Public Class Store
                     For Each r As DataRow In ds.Tables("tblRMZag").Rows
                         Dim n As Integer
                         If Convert.ToString(r("RMZ_SKLADISTE")) = Convert.ToString(ulaz("skladiste")) AndAlso Convert.ToString(r("RMZ_VD")) = Convert.ToString(ulaz("vrstaDokumenta")) AndAlso
+                           Not IsDBNull(r("RMZ_DATDOK")) AndAlso CDate(r("RMZ_DATDOK")).Year = CInt(ulaz("godinaDokumenta")) AndAlso Integer.TryParse(Convert.ToString(r("RMZ_DOK")), n) Then broj = Math.Max(broj, n)
+                    Next
+                End If
+            End SyncLock
+            Return New Dictionary(Of String, Object) From {{"", (broj + 1).ToString("000000")}}
+        End If
+        ' Another document's new number (DajMiNoviBrojDokumenta; the supplier orders' of every warehouse,
+        ' DajMiNoviBrojDokumentaNarudzbaDob): one more than the largest kept for the (warehouse,) kind and year.
+        If op.Name = "DajMiNoviBrojDokumenta" OrElse op.Name = "DajMiNoviBrojDokumentaNarudzbaDob" Then
+            Dim broj As Integer = 0
+            SyncLock _lock
+                Dim ds = Kept(firma, "Robno", False)
+                If ds IsNot Nothing AndAlso ds.Tables.Contains("tblRMZag") Then
+                    For Each r As DataRow In ds.Tables("tblRMZag").Rows
+                        Dim n As Integer
+                        If (Not ulaz.ContainsKey("skladiste") OrElse Convert.ToString(r("RMZ_SKLADISTE")) = Convert.ToString(ulaz("skladiste"))) AndAlso Convert.ToString(r("RMZ_VD")) = Convert.ToString(ulaz("VD")) AndAlso
                            Not IsDBNull(r("RMZ_DATDOK")) AndAlso CDate(r("RMZ_DATDOK")).Year = CInt(ulaz("godinaDokumenta")) AndAlso Integer.TryParse(Convert.ToString(r("RMZ_DOK")), n) Then broj = Math.Max(broj, n)
                     Next
                 End If
