@@ -78,7 +78,7 @@ Partial Public Class InventuraForm
         ' UpdateGridZagThreadSafe disposes this instance once the grid has been filled.
         clAsync = New classRMAsync(Me, Name, "Zag")
         populateThread = New Thread(Sub()
-                                        dtZag = classRMZag.PopulateGridZagNivInv(_Konto, _vrstaDokumenta, vrGodMjes, Mjesec, Godina)
+                                        clAsync.PopulateGridZaglavlja(6, CStr(_Konto), _vrstaDokumenta, vrGodMjes, Mjesec, Godina)
                                     End Sub)
         populateThread.IsBackground = True
         populateThread.Name = "PopulateGridZag"

@@ -46,6 +46,10 @@ Partial Public Class Store
                     Dim postojeci = t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) CInt(r(kljuc)) = novo)
                     If postojeci IsNot Nothing Then t.Rows.Remove(postojeci)
                     t.Rows.Add(red)
+                    ' A transfer (kind 5) is kept on the receiving side too; the answer names that header/line (OTAC_ID:id).
+                    If CInt(If(vrijednost("Tip"), If(vrijednost("TipStavke"), 0))) = 5 Then
+                        Return Odgovor(op, New Dictionary(Of String, Object) From {{"newID", novo}, {"oldID", staro}, {"sOdgovor", "OTAC_ID:" & Prijem(ds, t, red, ulaz)}})
+                    End If
                     Return Odgovor(op, New Dictionary(Of String, Object) From {{"newID", novo}, {"oldID", staro}})
                 Case "Nivelacija_Nova", "Inventura_Nova", "InventuraPeriodicna_Nova"
                     Dim skladiste = CInt(vrijednost("Skladiste"))
@@ -137,6 +141,35 @@ Partial Public Class Store
     Private Shared Function Polja(tip As Type) As IEnumerable(Of PropertyInfo)
         Dim jednostavan = Function(t As Type) t.IsPrimitive OrElse {GetType(String), GetType(Decimal), GetType(Date), GetType(Guid)}.Contains(t)
         Return tip.GetProperties().Where(Function(p) p.GetIndexParameters().Length = 0 AndAlso p.Name.Length > 4 AndAlso p.Name(3) = "_"c AndAlso jednostavan(If(Nullable.GetUnderlyingType(p.PropertyType), p.PropertyType)))
+    End Function
+
+    ''' <summary>A transfer's receiving side: for a header, its copy in the receiving warehouse (sent as RMZ_ISPORUKA_BROJ), for a
+    ''' line, the incoming line the program sends with it (table Stavka2); kept once (later saves replace it), gives its id.</summary>
+    Private Shared Function Prijem(ds As DataSet, t As DataTable, red As DataRow, ulaz As Dictionary(Of String, Object)) As Integer
+        Dim drugi As DataRow
+        Dim par = If(t.TableName = "tblRMZag", "RMZ_OTAC_ID", "RMS_OTACID")
+        If t.TableName = "tblRMZag" Then
+            drugi = t.NewRow()
+            drugi.ItemArray = red.ItemArray
+            drugi("RMZ_SKLADISTE") = red("RMZ_ISPORUKA_BROJ") : drugi("RMZ_ISPORUKA_BROJ") = red("RMZ_SKLADISTE") : drugi("RMZ_OTAC_ID") = red("RMZ_ID")
+        Else
+            Dim stavka = ulaz.Values.OfType(Of DataSet)().Select(Function(x) x.Tables("Stavka2")).FirstOrDefault(Function(x) x IsNot Nothing AndAlso x.Rows.Count > 0)
+            drugi = t.NewRow()
+            If stavka IsNot Nothing Then
+                For Each c As DataColumn In stavka.Columns
+                    If t.Columns.Contains(c.ColumnName) Then drugi(c.ColumnName) = stavka.Rows(0)(c)
+                Next
+            End If
+            drugi("RMS_OTACID") = red("RMS_ID")
+        End If
+        Dim id = If(IsDBNull(red(par)), 0, CInt(red(par)))
+        If id <= 0 Then id = NajveciId(ds) + 1
+        drugi(0) = id
+        Dim postojeci = t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) CInt(r(0)) = id)
+        If postojeci IsNot Nothing Then t.Rows.Remove(postojeci)
+        t.Rows.Add(drugi)
+        red(par) = id
+        Return id
     End Function
 
     ''' <summary>The kind of a kept warehouse (SKL_VRSTA_SKLADISTA), 0 when it is not kept.</summary>
