@@ -105,6 +105,14 @@ Partial Public Class Store
                     r("RMZ_SKLADISTE2") = r("RMZ_ISPORUKA_BROJ") : r("RMZ_TKM2") = r("RMZ_TKM") : r("X") = 0
                 Next
             End If
+            ' A transfer's lines name the receiving side's prices (of its incoming line, RMS_OTACID).
+            If op.Name = "PopulateGridPrijenosniceSta" Then
+                kopija.Columns.Add("RMS_NC2", GetType(Decimal)) : kopija.Columns.Add("RMS_MPC2", GetType(Decimal))
+                For Each r As DataRow In kopija.Rows
+                    Dim ulazna = izvor.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x(0)) = Convert.ToString(r("RMS_OTACID")))
+                    If ulazna IsNot Nothing Then r("RMS_NC2") = ulazna("RMS_NC") : r("RMS_MPC2") = ulazna("RMS_MPC")
+                Next
+            End If
             pogled.Tables.Add(kopija)
             Dim izlaz As New Dictionary(Of String, Object)
             If op.ReturnType IsNot Nothing Then izlaz("") = Napravi(op.ReturnType, "Result", pogled, VrstaOperacije.Citanje, Nothing)

@@ -97,6 +97,33 @@ Public Class JobsDokumentiTests
         Return If(e.Cancel, -1, n)
     End Function
 
+    ''' <summary>Runs the call, answers each message box it opens (yes to a question, else closes it) and gives their texts.</summary>
+    Private Shared Function Tekstovi(ByVal poziv As Action) As List(Of String)
+        Dim lista As New List(Of String)
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim m = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal)
+                                   If m Is Nothing Then Exit Sub
+                                   lista.Add(String.Join(" | ", m.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) CStr(x.GetValue(m)))))
+                                   Dim da = Dugmad(m).FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes OrElse b.Text.Replace("&", "") = "Yes")
+                                   If da Is Nothing Then m.Close() Else da.PerformClick()
+                               End Sub
+            t.Start()
+            poziv()
+            t.Stop()
+        End Using
+        Return lista
+    End Function
+
+    Private Shared Iterator Function Dugmad(ByVal c As Control) As IEnumerable(Of Button)
+        For Each d As Control In c.Controls
+            If TypeOf d Is Button Then Yield CType(d, Button)
+            For Each b In Dugmad(d)
+                Yield b
+            Next
+        Next
+    End Function
+
     ' The screen of the ribbon item with its window and its Load.
     Private Shared Function Otvorena(Of T As Form)(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As T
         Dim forma = Otvori(Of T)(f, strana, komanda)
@@ -126,7 +153,8 @@ Public Class JobsDokumentiTests
                 Assert.Equal(0, Unesi(p.txtSifra, CStr(s(0))))
                 p.ceKolicina.EditValue = s(1)
                 Assert.Equal(0, Unesi(p.ceKolicina, CStr(s(1))))
-                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(p.btnSnimiSta)))
+                ' The source warehouse has no stock of it: the screen asks whether to move more than the stock (yes).
+                Assert.StartsWith(LR(346) & " " & CStr(s(0)), Assert.Single(Tekstovi(Sub() Klik(p.btnSnimiSta))))
             Next
             Assert.True(SacekajDok(Function() p.GVSta.RowCount = 2 AndAlso Enumerable.Range(0, 2).All(Function(i) CInt(p.GVSta.GetRowCellValue(i, p.colRMS_ID)) > 0)))
             ZatvoriPoruke(Sub() Klik(p.btnOtkaziSta))
