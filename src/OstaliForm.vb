@@ -85,7 +85,7 @@ Partial Public Class OstaliForm
     Private clZag As classRMZag
     Private clSta As classRMSta
     Private myArtikalStruktura As ArtikalStruktura
-    Private xDTGodine As DataTable
+    Private xDTGodine As New DataTable("Godine")
     ''' <summary>
     ''' The same UI-thread rule as for the save threads applies here.
     ''' </summary>

@@ -97,6 +97,46 @@ Public Class JobsDokumentiTests
         Return If(e.Cancel, -1, n)
     End Function
 
+    ' Another document (a stock entry outside the purchase, OstaliForm) in wholesale warehouse 1: the header without its
+    ' accompanying document is refused with a warning; with it, it saves; two lines (quantities in) save; a new screen's
+    ' reload reads the header and its two lines back.
+    <Fact>
+    Public Sub OstaliDokumentSavesAHeaderAndTwoLines()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim o = Otvorena(Of OstaliForm)(f, f.rpVP, f.btnVPOstaliDokumenti)
+            Assert.True(SacekajDok(Function() o.GCZag.DataSource IsNot Nothing))
+            Klik(o.btnNovoZaglavlje)
+            o.txtBroj.Text = "1"
+            o.deDatum.EditValue = Today
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(o.btnSnimiZag)))
+            o.txtTipDok.Text = "Zapisnik 3"
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(o.btnSnimiZag)))
+            Assert.True(SacekajDok(Function() o.GVZag.RowCount = 1 AndAlso CInt(o.GVZag.GetFocusedRowCellValue(o.colRMZ_ID)) > 0))
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(o.btnNovaStavka)))
+            For Each s In {({"A1", 5D}), ({"A2", 6D})}
+                Assert.Equal(0, Unesi(o.txtSifra, CStr(s(0))))
+                o.ceUlaz.EditValue = s(1)
+                Assert.Equal(0, Unesi(o.ceUlaz, CStr(s(1))))
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(o.btnSnimiSta)))
+            Next
+            Assert.True(SacekajDok(Function() o.GVSta.RowCount = 2))
+            ZatvoriPoruke(Sub() Klik(o.btnOtkaziSta))
+            Sacekaj(10)
+            ZatvoriPoruke(Sub() o.Close())
+        End Using
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim o = Otvorena(Of OstaliForm)(f, f.rpVP, f.btnVPOstaliDokumenti)
+            Assert.True(SacekajDok(Function() o.GVZag.RowCount = 1))
+            Assert.Equal("Zapisnik 3", CStr(o.GVZag.GetFocusedRowCellValue("RMZ_DOKPRATECI")))
+            Assert.True(SacekajDok(Function() o.GVSta.RowCount = 2))
+            Dim a2 = o.GVSta.LocateByValue(0, o.colRMS_SIFRA, "A2")
+            Assert.Equal(6D, CDec(o.GVSta.GetRowCellValue(a2, "RMS_ULAZ")))
+            ZatvoriPoruke(Sub() o.Close())
+        End Using
+    End Sub
+
     ''' <summary>Runs the call, answers each message box it opens (yes to a question, else closes it) and gives their texts.</summary>
     Private Shared Function Tekstovi(ByVal poziv As Action) As List(Of String)
         Dim lista As New List(Of String)
