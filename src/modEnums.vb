@@ -153,6 +153,7 @@ Public Enum DOCPARENT As Short
     Temp = 400
 End Enum
 
+' The journal view (myPRIKAZ 0, "Dnevnik"), the one where OstaliForm's documents are entered; a year/month view is 1.
 Public Enum myPRIKAZTypes
-    S01_PrikazBezStavki = 1
+    S01_PrikazBezStavki = 0
 End Enum

@@ -105,7 +105,7 @@ Public Class JobsDokumentiTests
         Using f As New MainForm
             Dim h = f.Handle
             Dim o = Otvorena(Of OstaliForm)(f, f.rpVP, f.btnVPOstaliDokumenti)
-            Assert.True(SacekajDok(Function() o.GCZag.DataSource IsNot Nothing))
+            Assert.True(SacekajDok(Function() o.GCZag.DataSource IsNot Nothing AndAlso o.btnNovoZaglavlje.Enabled))
             Klik(o.btnNovoZaglavlje)
             o.txtBroj.Text = "1"
             o.deDatum.EditValue = Today
