@@ -93,7 +93,7 @@ Partial Public Class Store
                 ElseIf zaglavlja Then
                     If Convert.ToString(r("RMZ_SKLADISTE")) <> Convert.ToString(vrijednost("Konto")) Then Continue For
                     If Not {Nothing, "", "0"}.Contains(Convert.ToString(vrijednost("VD"))) AndAlso Convert.ToString(r("RMZ_VD")) <> Convert.ToString(vrijednost("VD")) Then Continue For
-                ElseIf Convert.ToString(r("RMZ_ID")) <> Convert.ToString(If(vrijednost("ZagID"), vrijednost("ID_ili_Skladiste"))) Then
+                ElseIf Convert.ToString(r("RMZ_ID")) <> Convert.ToString(If(vrijednost("ZagID"), If(vrijednost("ID_ili_Skladiste"), vrijednost("ID")))) Then
                     Continue For
                 End If
                 kopija.ImportRow(r)
