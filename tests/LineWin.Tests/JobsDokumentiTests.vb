@@ -137,6 +137,27 @@ Public Class JobsDokumentiTests
         End Using
     End Sub
 
+    ' The transfers and the other documents of the VP, MP and PRO pages are one screen each, of another kind: each item
+    ' opens its screen on its page's warehouse (VP 1, MP 2, PRO 3) and lists that warehouse's documents of its kind.
+    <Fact>
+    Public Sub TransferAndOtherDocumentItemsOfEachPageOpenOnThatPagesWarehouse()
+        Using f As New MainForm
+            Dim h = f.Handle
+            For Each par In {Tuple.Create(CObj(f.rpVP), CObj(f.btnVPPrijenosnice), 1), Tuple.Create(CObj(f.rpMP), CObj(f.btnMPPrijenosnice), 2), Tuple.Create(CObj(f.rpPRO), CObj(f.btnPROPrijenosnice), 3),
+                             Tuple.Create(CObj(f.rpVP), CObj(f.btnVPOstaliDokumenti), 1), Tuple.Create(CObj(f.rpMP), CObj(f.btnMPOstaliDokumenti), 2), Tuple.Create(CObj(f.rpPRO), CObj(f.btnPROOstaliDokumenti), 3)}
+                KlikniMeni(f, par.Item1, par.Item2)
+                Dim forma = f.MdiChildren.Single()
+                Dim fh = forma.Handle
+                Ucitana(forma)
+                Assert.Equal(par.Item3, CInt(forma.GetType().GetField("_Konto", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(forma)))
+                Dim grid = CType(forma.GetType().GetField("_GCZag", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(forma), Control)
+                Assert.True(SacekajDok(Function() grid.GetType().GetProperty("DataSource").GetValue(grid) IsNot Nothing))
+                ZatvoriPoruke(Sub() forma.Close())
+                forma.Dispose()
+            Next
+        End Using
+    End Sub
+
     ''' <summary>Runs the call, answers each message box it opens (yes to a question, else closes it) and gives their texts.</summary>
     Private Shared Function Tekstovi(ByVal poziv As Action) As List(Of String)
         Dim lista As New List(Of String)
