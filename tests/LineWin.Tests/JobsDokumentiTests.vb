@@ -138,7 +138,7 @@ Public Class JobsDokumentiTests
     End Sub
 
     ' The transfers and the other documents of the VP, MP and PRO pages are one screen each, of another kind: each item
-    ' opens its screen on its page's warehouse (VP 1, MP 2, PRO 3) and lists that warehouse's documents of its kind.
+    ' opens its screen on its page's warehouse (VP 1, MP 2, PRO 3), and the screen's header list reaches its grid.
     <Fact>
     Public Sub TransferAndOtherDocumentItemsOfEachPageOpenOnThatPagesWarehouse()
         Using f As New MainForm
@@ -209,6 +209,8 @@ Public Class JobsDokumentiTests
             p.cboKonto2.EditValue = 4S
             Assert.Equal(0, ZatvoriPoruke(Sub() Klik(p.btnSnimiZag)))
             Assert.True(SacekajDok(Function() p.GVZag.RowCount = 1 AndAlso CInt(p.GVZag.GetFocusedRowCellValue(p.colRMZ_ID)) > 0))
+            ' The receiving side's header the server made for it.
+            Assert.True(CInt(p.GVZag.GetFocusedRowCellValue(p.colRMZ_OTAC_ID)) > 0)
             Assert.Equal(0, ZatvoriPoruke(Sub() Klik(p.btnNovaStavka)))
             For Each s In {({"A1", 3D}), ({"A2", 4D})}
                 Assert.Equal(0, Unesi(p.txtSifra, CStr(s(0))))
