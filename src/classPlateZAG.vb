@@ -70,13 +70,13 @@ Public Class classPlateZAG
         End Try
     End Sub
 
-    ''' <summary>The months as ID (1 to 12) and Tip (the month's name, LR 801 to 812).</summary>
+    ''' <summary>The months as ID (801 to 812, the month's value the payroll screens and reports take less 800) and Tip (the month's name, LR 801 to 812).</summary>
     Friend Shared Function GetMjeseci() As DataTable
         Dim dt As New DataTable("Mjeseci")
         dt.Columns.Add("ID", GetType(Short))
         dt.Columns.Add("Tip", GetType(String))
         For m As Short = 1 To 12
-            dt.Rows.Add(m, LR(800 + m, -1))
+            dt.Rows.Add(800 + m, LR(800 + m, -1))
         Next
         Return dt
     End Function

@@ -34,6 +34,10 @@ Partial Public Class classSSDnevni
             .Columns.Add("SSM_DDC", Type.GetType("System.String"))
             .Columns.Add("SSM_KNJIZENO", Type.GetType("System.Boolean"))
             .Columns.Add("SSM_DATUM_VRIJEME", Type.GetType("System.DateTime"))
+            ' The names joined to a line (asset, partner, counter-account), which SSSingleForm writes.
+            .Columns.Add("Naziv", Type.GetType("System.String"))
+            .Columns.Add("Partner", Type.GetType("System.String"))
+            .Columns.Add("Protukonto", Type.GetType("System.String"))
             .PrimaryKey = New DataColumn() {.Columns("SSM_ID")}
         End With
     End Sub

@@ -113,12 +113,28 @@ Partial Public Class Store
         ' items are those whose VZ_ID is its header's id (ZagID).
         If op.Name.StartsWith("Vauceri_") Then porodica = If(op.Name.EndsWith("Sta") OrElse op.Name.EndsWith("Stavku"), "VauceriSta", "VauceriZag")
         If op.Name = "Vauceri_PopulateGridSta" Then ulaz("VZ_ID") = ulaz("ZagID")
+        ' The volunteers' payroll headers and items (VOL_SnimiZag, VOL_SnimiSta ...) are kept apart (seed VOLZag, VOLSta);
+        ' a header's items are those whose VZ_ID is its id (ZagID).
+        If op.Name.StartsWith("VOL_") Then porodica = If(op.Name.EndsWith("Sta", StringComparison.OrdinalIgnoreCase), "VOLSta", "VOLZag")
+        If op.Name = "VOL_PopulateGridSta" Then ulaz("VZ_ID") = ulaz("ZagID")
+        ' The contracts' headers and items (Tenderi_SnimiZag, Tenderi_SnimiSta ...) are kept apart (seed TenderiZag, TenderiSta);
+        ' a contract's items are those whose UG_ID is its id (ID), the list those of a year and kind (Tenderi.vb).
+        If op.Name.StartsWith("Tenderi_") Then porodica = If(op.Name.EndsWith("Sta"), "TenderiSta", "TenderiZag")
+        If op.Name = "Tenderi_PopulateGridSta" Then ulaz("UG_ID") = ulaz("ID")
+        If op.Name = "Tenderi_PopulateGridZag" Then Return Ugovori(op, ulaz)
         ' The real-estate objects and the hotel's properties share their operations' names: kept apart.
         If op.Contract = "ICloudReal" AndAlso porodica = "Objekti" Then porodica = "RealObjekti"
         Dim firma = ulaz.Where(Function(p) p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) >= 0 AndAlso TypeOf p.Value Is String).Select(Function(p) CStr(p.Value)).FirstOrDefault()
         If firma Is Nothing Then firma = ""
         ' A read of a family's zipped bytes (Materijal_PopulateGrid_Byte) reads the family (Materijal), unless the bytes' own family is kept.
         If porodica.EndsWith("_Byte", StringComparison.OrdinalIgnoreCase) AndAlso Kept(firma, porodica, False) Is Nothing Then porodica = porodica.Substring(0, porodica.Length - 5)
+        ' The fixed-asset journal's lines (CloudGK SnimiStavku_Stalna ...) are kept apart from the asset list (family
+        ' Stalna), as the ledger's under GKStavke; its orders and next order number come from them (SSDnevnik.vb).
+        If op.Contract = "ICloudGK" AndAlso {"SnimiStavku_Stalna", "PopulateGrid_Stalna", "LoadStavku_Stalna", "BrisiStavku_Stalna", "PopulateTreeListView_Stalna", "GetZadnjiNalog_Stalna"}.Contains(op.Name) Then
+            porodica = "SSStavke"
+            Dim ss = SSDnevnik(op, firma, ulaz)
+            If ss IsNot Nothing Then Return ss
+        End If
         ' The goods documents' headers and lines (Roba.vb).
         Dim roba = Robno(op, firma, ulaz)
         If roba IsNot Nothing Then Return roba

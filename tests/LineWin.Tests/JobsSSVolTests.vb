@@ -1,0 +1,145 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports LineWin
+
+' The fixed-assets journal (SS page), the volunteers' payroll (PLA page) and the contracts with customers and suppliers
+' (AL page) as the program runs them: the ribbon click of MainForm opens the screen, the screen takes two new items and
+' once a mistake its code checks, and the stand-in cloud server (stubs/CloudServer, in-process on 127.0.0.1) keeps what
+' was saved; the program's own reload reads it back.
+Public Class JobsSSVolTests
+    Implements IDisposable
+
+    Private ReadOnly server As CloudServer.Server
+
+    Public Sub New()
+        Prijavi()
+        server = StandInServer()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        server.Stop()
+    End Sub
+
+    ''' <summary>Runs a form's Load, which a shown main window's MDI child gets (the test's main window stays hidden).</summary>
+    Private Shared Function Ucitaj(Of T As Form)(ByVal forma As T) As T
+        GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(forma, New Object() {EventArgs.Empty})
+        Return forma
+    End Function
+
+    Private Shared Function Pokreni(Of T As Form)(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As T
+        Return Ucitaj(Otvori(Of T)(f, strana, komanda))
+    End Function
+
+    Private Shared Sub NapustiPolje(ByVal c As Control)
+        GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Raises a control's validation, as leaving the field does.</summary>
+    Private Shared Sub Potvrdi(ByVal c As Control)
+        GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {New System.ComponentModel.CancelEventArgs})
+    End Sub
+
+    ''' <summary>Runs the call, closes each modal window it opens and gives their texts.</summary>
+    Private Shared Function TekstoviPoruka(ByVal poziv As Action) As List(Of String)
+        Dim tekstovi As New List(Of String)
+        Dim zatvoreni As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim f = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal AndAlso Not zatvoreni.Contains(x))
+                                   If f Is Nothing Then Exit Sub
+                                   zatvoreni.Add(f)
+                                   tekstovi.Add(f.GetType().Name & ": " & String.Join(" | ", f.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(p) p.FieldType Is GetType(String)).Select(Function(p) CStr(p.GetValue(f)))))
+                                   f.Close()
+                               End Sub
+            t.Start()
+            poziv()
+            t.Stop()
+        End Using
+        Return tekstovi
+    End Function
+
+    <Fact>
+    Public Sub FixedAssetsJournalSavesAnOrderOfTwoLinesAndWarnsOfAMissingAsset()
+        ' The order type 40, through the program's own code-list save.
+        classVrsteNaloga.QueueVrsteNaloga(1)
+        If classVrsteNaloga.cacheVrsteNaloga.Select("VN = '40'").Length = 0 Then
+            Dim vn = classVrsteNaloga.cacheVrsteNaloga.NewRow()
+            vn("VN") = "40"
+            vn("VN_NAZIV") = "Stalna sredstva"
+            vn("VN_Aktivno") = 1
+            classVrsteNaloga.Snimi(True, vn)
+        End If
+        ' The journal's local table gets its columns at the program's start (MainForm's exchange of offline data).
+        classSSDnevni.cachoSSMaster_CreateStructure()
+        Using f As New MainForm
+            Dim d = Pokreni(Of SSDnevniForm)(f, f.rpSiS, f.SSUnosPodataka)
+            Assert.Equal(0, d.GViewTree.RowCount)
+            Klik(d.btnNovi)
+            Dim s = Ucitaj(f.MdiChildren.OfType(Of SSSingleForm)().Single())
+            s.LookUpVN.EditValue = "40"
+            NapustiPolje(s.LookUpVN)
+            Assert.Equal("000001", s.txtBrojNaloga.Text)
+            For Each stavka In {({"100", "1000"}), ({"101", "500"})}
+                s.txtSifra.Text = stavka(0)
+                s.txtDokument.Text = "UF-12"
+                s.deDatumDok.EditValue = Today
+                s.txtOpisKnjizenja.Text = "Nabavka opreme"
+                s.ceDuguje.EditValue = CDec(stavka(1))
+                Dim poruke = TekstoviPoruka(Sub() Klik(s.btnSnimi))
+                Assert.True(poruke.Count = 0, String.Join(Environment.NewLine, poruke))
+                Sacekaj(5)
+            Next
+            ' The mistake: a line without its asset.
+            s.txtSifra.Text = ""
+            s.ceDuguje.EditValue = 200D
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(s.btnSnimi)))
+            s.Close()
+            d.Close()
+            Sacekaj(5)
+            d = Pokreni(Of SSDnevniForm)(f, f.rpSiS, f.SSUnosPodataka)
+            Assert.True(SacekajDok(Function() d.GViewTree.RowCount = 1))
+            Assert.Equal("40", d.GViewTree.GetRowCellValue(0, d.collSSM_VN))
+            Assert.Equal("000001", d.GViewTree.GetRowCellValue(0, d.collSSM_NALOG))
+            Assert.True(SacekajDok(Function() d.GView.RowCount = 2))
+            Assert.Equal({"100", "101"}, {0, 1}.Select(Function(i) CStr(d.GView.GetRowCellValue(i, d.colSSM_SIFRA))).OrderBy(Function(x) x))
+            Assert.Equal(1500D, CDec(d.GView.GetRowCellValue(0, d.colSSM_DUGUJE)) + CDec(d.GView.GetRowCellValue(1, d.colSSM_DUGUJE)))
+            d.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub VolunteersPayrollSavesTwoMonthsAndClearsAnUnknownAccount()
+        Using f As New MainForm
+            Dim v = Pokreni(Of VolonteriForm)(f, f.rpPLACE, f.btnVOLObracun)
+            Assert.Equal(0, CType(v.GCZag.DataSource, DataTable).Rows.Count)
+            ' The mistake: an account the chart does not know opens the chart's picker; closed, the field is cleared.
+            Klik(v.btnNovoZaglavlje)
+            v.txtKontoObPIO.Text = "9999"
+            Assert.Equal(1, ZatvoriPoruke(Sub() Potvrdi(v.txtKontoObPIO)))
+            Assert.Equal("", v.txtKontoObPIO.Text)
+            Klik(v.btnIzlaz)
+            For Each mjesec In {801, 802}
+                Klik(v.btnNovoZaglavlje)
+                v.cboGodina.EditValue = 2026
+                v.cboMjesec.EditValue = mjesec
+                v.ceOSNOV.EditValue = 400D + mjesec - 801
+                Dim poruke = TekstoviPoruka(Sub() Klik(v.btnPrint))
+                Assert.True(poruke.Count = 0, String.Join(Environment.NewLine, poruke))
+            Next
+            Assert.Equal(2, CType(v.GCZag.DataSource, DataTable).Rows.Count)
+            v.Close()
+            v = Pokreni(Of VolonteriForm)(f, f.rpPLACE, f.btnVOLObracun)
+            Dim zag = CType(v.GCZag.DataSource, DataTable)
+            Assert.Equal({801, 802}, zag.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("VZ_MJESEC"))).ToArray())
+            Assert.All(zag.Rows.Cast(Of DataRow), Sub(r) Assert.Equal(2026, CInt(r("VZ_GODINA"))))
+            ' The edit of the second month reads its header back.
+            v.GVZag.FocusedRowHandle = 1
+            Klik(v.btnIzmjeniZaglavlje)
+            Assert.Equal(401D, CDec(v.ceOSNOV.EditValue))
+            Assert.Equal(LR(802, -1), v.cboMjesec.Text)
+            Klik(v.btnIzlaz)
+            v.Close()
+        End Using
+    End Sub
+
+End Class
