@@ -979,8 +979,9 @@ Public Class classServisiRM
     ''' <summary>Gives the table and the message to the form's callback on the form's thread.</summary>
     Private Sub Javi(ByVal Callback As String, ByVal dt As DataTable, ByVal sMsg As String)
         If _clientApp Is Nothing OrElse _clientApp.IsDisposed Then Exit Sub
-        Dim forma As Object = _clientApp
-        _clientApp.Invoke(New MethodInvoker(Sub() CallByName(forma, Callback, CallType.Method, dt, NullToPrazno(sMsg))))
+        ' The forms declare some callbacks Friend (UgovoriTenderiForm's), which a late-bound call does not reach.
+        Dim metoda = _clientApp.GetType().GetMethod(Callback, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
+        _clientApp.Invoke(New MethodInvoker(Sub() metoda.Invoke(_clientApp, New Object() {dt, NullToPrazno(sMsg)})))
     End Sub
 
     ''' <summary>

@@ -123,7 +123,15 @@ Public Class JobsSSVolTests
                 v.cboGodina.EditValue = 2026
                 v.cboMjesec.EditValue = mjesec
                 v.ceOSNOV.EditValue = 400D + mjesec - 801
-                Dim poruke = TekstoviPoruka(Sub() Klik(v.btnPrint))
+                Dim poruke = TekstoviPoruka(Sub()
+                                                Try
+                                                    Klik(v.btnPrint)
+                                                Catch ex As Exception
+                                                    Dim host = CType(GetType(DevExpress.XtraGrid.GridControl).GetField("Host", BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Public).GetValue(v.GCSta), DataGridView)
+                                                    Dim hc = CType(GetType(DevExpress.XtraGrid.Views.Base.ColumnView).GetField("_hostCols", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(v.GVSta), System.Collections.IList)
+                                                    Throw New Exception("DIAG host=" & host.Columns.Count & " hostCols=" & hc.Count & " vis=" & v.GVSta.VisibleColumns.Count & " handle=" & host.IsHandleCreated & " gcvis=" & v.GCSta.Visible & " " & ex.ToString)
+                                                End Try
+                                            End Sub)
                 Assert.True(poruke.Count = 0, String.Join(Environment.NewLine, poruke))
             Next
             Assert.Equal(2, CType(v.GCZag.DataSource, DataTable).Rows.Count)
@@ -139,6 +147,77 @@ Public Class JobsSSVolTests
             Assert.Equal(LR(802, -1), v.cboMjesec.Text)
             Klik(v.btnIzlaz)
             v.Close()
+        End Using
+    End Sub
+
+    ''' <summary>The partner UP1 and the articles UA1, UA2, saved through the program's own code-list saves (as JobsFaktureTests does).</summary>
+    Private Shared Sub PartnerIArtikli()
+        classPartneri.QueuePartneri(1)
+        Dim p = classPartneri.cachePartneri.NewRow
+        p("P_SIFRA") = "UP1" : p("P_NAZIV") = "Partner ugovora d.o.o." : p("P_TIP") = 254 : p("P_Aktivno") = 1
+        Dim cp As New classPartneri()
+        cp.SnimiAsync(True, p)
+        classArtikal.QueueArtikli(1)
+        For Each a In {({"UA1", "Papir A4", "kom"}), ({"UA2", "Toner", "kom"})}
+            Dim r = classArtikal.cacheArtikli.NewRow()
+            r("ART_SIFRA") = a(0) : r("ART_NAZIV") = a(1) : r("ART_JM") = a(2) : r("ART_GRUPA") = 1 : r("ART_TARIFA") = "E" : r("ART_VRSTA") = 0 : r("ART_AKTIVNO") = True
+            Using c As New classArtikal
+                c.Snimi(r)
+            End Using
+        Next
+        Assert.True(SacekajDok(Function()
+                                   classPartneri.QueuePartneri(1)
+                                   Return classPartneri.cachePartneri.Rows.Find("UP1") IsNot Nothing
+                               End Function))
+        classArtikal.QueueArtikli(1)
+    End Sub
+
+    <Fact>
+    Public Sub ContractsWithCustomersAndSuppliersSaveOneWithTwoItemsEachAndWarnOfAMissingPartner()
+        PartnerIArtikli()
+        Using f As New MainForm
+            Dim vrste = {Tuple.Create(CObj(f.ALUgovoriKupci), 0, 152), Tuple.Create(CObj(f.ALUgovoriDobavljaci), 1, 153)}
+            For Each vrsta In vrste
+                Dim u = Pokreni(Of UgovoriTenderiForm)(f, f.rpALATI, vrsta.Item1)
+                Assert.Equal(vrsta.Item2, u.myTip)
+                Assert.Equal(LR(2336, -1) & " " & LR(vrsta.Item3, -1), u.Text)
+                Assert.True(SacekajDok(Function() TypeOf u.GCZag.DataSource Is DataTable))
+                Assert.Equal(0, u.GVZag.RowCount)
+                ' The mistake: a contract without its partner.
+                Klik(u.btnNovoZaglavlje)
+                u.txtBroj.Text = "UG-" & vrsta.Item2
+                u.deDatum.EditValue = New Date(gUserGodina, 3, 1)
+                u.MRUNaslov.Text = "Godisnja isporuka"
+                Assert.Equal(1, ZatvoriPoruke(Sub() Klik(u.btnSnimiZag)))
+                u.txtPartner.Text = "UP1"
+                Potvrdi(u.txtPartner)
+                Dim poruke = TekstoviPoruka(Sub() Klik(u.btnSnimiZag))
+                Assert.True(poruke.Count = 0, String.Join(Environment.NewLine, poruke))
+                Assert.True(SacekajDok(Function() CInt(u.GVZag.GetRowCellValue(0, u.colUG_ID)) > 0))
+                Klik(u.btnNovaStavka)
+                For Each stavka In {({"UA1", "100"}), ({"UA2", "4"})}
+                    u.txtSifra.Text = stavka(0)
+                    Potvrdi(u.txtSifra)
+                    u.ceKolicina.EditValue = CDec(stavka(1))
+                    u.ceVPC.EditValue = 2.5D
+                    poruke = TekstoviPoruka(Sub() Klik(u.btnSnimiSta))
+                    Assert.True(poruke.Count = 0, String.Join(Environment.NewLine, poruke))
+                Next
+                Assert.True(SacekajDok(Function() u.GVSta.RowCount = 2 AndAlso {0, 1}.All(Function(i) CInt(u.GVSta.GetRowCellValue(i, u.colUGS_ID)) > 0)))
+                Klik(u.btnOtkaziSta)
+                u.Close()
+            Next
+            ' Each list (reopened) shows its own kind's contract, its partner and its two items.
+            For Each vrsta In vrste
+                Dim u = Pokreni(Of UgovoriTenderiForm)(f, f.rpALATI, vrsta.Item1)
+                Assert.True(SacekajDok(Function() u.GVZag.RowCount = 1))
+                Assert.Equal("UG-" & vrsta.Item2, u.GVZag.GetRowCellValue(0, u.colUG_BROJUGOVORA))
+                Assert.Equal("Partner ugovora d.o.o.", u.GVZag.GetRowCellValue(0, u.colP_NAZIV))
+                Assert.True(SacekajDok(Function() u.GVSta.RowCount = 2))
+                Assert.Equal({"UA1", "UA2"}, {0, 1}.Select(Function(i) CStr(u.GVSta.GetRowCellValue(i, u.colUGS_SIFRA))).OrderBy(Function(x) x))
+                Assert.Equal("Toner", CStr(u.GVSta.GetRowCellValue(If(CStr(u.GVSta.GetRowCellValue(0, u.colUGS_SIFRA)) = "UA2", 0, 1), u.colART_NAZIV)))
+                u.Close()
+            Next
         End Using
     End Sub
 

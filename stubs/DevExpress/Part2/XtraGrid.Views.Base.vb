@@ -1304,7 +1304,8 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Dim vis = DisplayColumns()
                 Dim sel = CheckBoxSelectOn AndAlso MultiSelectOn
                 Dim sig = HostSignature()
-                If sig <> _hostSignature Then
+                ' The host may have lost the columns it was given (h.Columns found empty under Mono): built again.
+                If sig <> _hostSignature OrElse h.Columns.Count <> _hostCols.Count Then
                     _hostSignature = sig
                     h.RowCount = 0
                     h.Columns.Clear()
