@@ -123,15 +123,7 @@ Public Class JobsSSVolTests
                 v.cboGodina.EditValue = 2026
                 v.cboMjesec.EditValue = mjesec
                 v.ceOSNOV.EditValue = 400D + mjesec - 801
-                Dim poruke = TekstoviPoruka(Sub()
-                                                Try
-                                                    Klik(v.btnPrint)
-                                                Catch ex As Exception
-                                                    Dim host = CType(GetType(DevExpress.XtraGrid.GridControl).GetField("Host", BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Public).GetValue(v.GCSta), DataGridView)
-                                                    Dim hc = CType(GetType(DevExpress.XtraGrid.Views.Base.ColumnView).GetField("_hostCols", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(v.GVSta), System.Collections.IList)
-                                                    Throw New Exception("DIAG host=" & host.Columns.Count & " hostCols=" & hc.Count & " vis=" & v.GVSta.VisibleColumns.Count & " handle=" & host.IsHandleCreated & " gcvis=" & v.GCSta.Visible & " " & ex.ToString)
-                                                End Try
-                                            End Sub)
+                Dim poruke = TekstoviPoruka(Sub() Klik(v.btnPrint))
                 Assert.True(poruke.Count = 0, String.Join(Environment.NewLine, poruke))
             Next
             Assert.Equal(2, CType(v.GCZag.DataSource, DataTable).Rows.Count)
@@ -141,7 +133,8 @@ Public Class JobsSSVolTests
             Assert.Equal({801, 802}, zag.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("VZ_MJESEC"))).ToArray())
             Assert.All(zag.Rows.Cast(Of DataRow), Sub(r) Assert.Equal(2026, CInt(r("VZ_GODINA"))))
             ' The edit of the second month reads its header back.
-            v.GVZag.FocusedRowHandle = 1
+            Assert.Equal({400D, 401D}, zag.Rows.Cast(Of DataRow).Select(Function(r) CDec(r("VZ_OSNOVICA"))).ToArray())
+            v.GVZag.FocusedRowHandle = v.GVZag.LocateByValue(0, v.colVZ_MJESEC, 802)
             Klik(v.btnIzmjeniZaglavlje)
             Assert.Equal(401D, CDec(v.ceOSNOV.EditValue))
             Assert.Equal(LR(802, -1), v.cboMjesec.Text)
