@@ -1,9 +1,9 @@
 ' Stand-in cloud server: the fixed-asset journal (CloudGK *_Stalna). Its lines (SnimiStavku_Stalna, tblSSMaster, SSM_
-' columns) are kept under the family "SSStavke", apart from the asset list (family Stalna); the journal's orders and the
-' next order number of a kind come from those lines.
+' columns) are kept under the family "SSStavke", apart from the asset list (family Stalna); the journal's orders, the
+' next order number of a kind and the orders' print come from those lines.
 Partial Public Class Store
 
-    ''' <summary>The journal's orders (PopulateTreeListView_Stalna) or the next order number (GetZadnjiNalog_Stalna); Nothing for the journal's other operations, which the kept family answers.</summary>
+    ''' <summary>The journal's orders (PopulateTreeListView_Stalna), the next order number (GetZadnjiNalog_Stalna) or the orders' print (GK_SS_NaloziReport_Byte, kind 5); Nothing for the journal's other operations, which the kept family answers.</summary>
     Private Function SSDnevnik(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
         SyncLock _lock
             Dim ds = Kept(firma, "SSStavke", False)
@@ -28,6 +28,15 @@ Partial Public Class Store
                         If Integer.TryParse(Convert.ToString(r("SSM_NALOG")), n) Then broj = Math.Max(broj, n)
                     Next
                     Return New Dictionary(Of String, Object) From {{"", (broj + 1).ToString("000000")}, {"sMessage", ""}}
+                Case "GK_SS_NaloziReport_Byte"
+                    ' The print of the orders named 'VN-number-year' (comma-separated): their kept lines, zipped.
+                    Dim kopija As New DataSet("Nalozi")
+                    Dim t = If(ds Is Nothing OrElse ds.Tables.Count = 0, New DataTable("Nalozi"), ds.Tables(0).Clone())
+                    For Each r In stavke.Where(Function(x) Convert.ToString(ulaz("xNalozi")).Contains("'" & Convert.ToString(x("SSM_VN")) & "-" & Convert.ToString(x("SSM_NALOG")) & "-" & CDate(x("SSM_DATNALOG")).Year & "'"))
+                        t.ImportRow(r)
+                    Next
+                    kopija.Tables.Add(t)
+                    Return New Dictionary(Of String, Object) From {{"", Zip.Spakuj(kopija)}, {"sMessage", ""}}
             End Select
         End SyncLock
         ' A journal's lines are read by its kind, number and year.

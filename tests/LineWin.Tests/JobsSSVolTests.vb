@@ -103,7 +103,19 @@ Public Class JobsSSVolTests
             Assert.True(SacekajDok(Function() d.GView.RowCount = 2))
             Assert.Equal({"100", "101"}, {0, 1}.Select(Function(i) CStr(d.GView.GetRowCellValue(i, d.colSSM_SIFRA))).OrderBy(Function(x) x))
             Assert.Equal(1500D, CDec(d.GView.GetRowCellValue(0, d.colSSM_DUGUJE)) + CDec(d.GView.GetRowCellValue(1, d.colSSM_DUGUJE)))
+            ' Print: the selected order's preview.
+            d.GViewTree.ClearSelection()
+            d.GViewTree.SelectRow(0)
+            Dim prije = Application.OpenForms.Count
+            Klik(d.btnPrint)
+            Assert.Equal(prije + 1, Application.OpenForms.Count)
+            Application.OpenForms.Cast(Of Form)().Last().Close()
             d.Close()
+        End Using
+        Using r As New GKNaloziReport("'40-000001-" & Today.Year & "'", 5)
+            Dim stavke = CType(r.DataSource, DataTable)
+            Assert.Equal(2, stavke.Rows.Count)
+            Assert.Equal(1500D, stavke.Rows.Cast(Of DataRow)().Sum(Function(x) CDec(x("SSM_DUGUJE"))))
         End Using
     End Sub
 
