@@ -203,8 +203,7 @@ Public Class JobsUpitRobnoTests
     End Function
 
     ' The articles' card from the VP page: with no article ticked it warns and makes no report; with both articles and
-    ' the page's warehouses, for this month, its lines are the receipt of A1 (10 in) and A2 (20 in) and the invoice of
-    ' A1 (4 out): A1's stock is 10 - 4.
+    ' the page's warehouses, for this month, A1's lines are the receipt (10 in) and the invoice (4 out), A2's the receipt (20 in).
     <Fact>
     Public Sub ArticlesCardShowsTheReceiptInAndTheInvoiceOut()
         Dokumenti()
@@ -220,17 +219,17 @@ Public Class JobsUpitRobnoTests
             k.rgVrsta.SelectedIndex = 1
             Dim redovi = Ispisano(k.btnPrintaj)
             Dim kol = Function(x As Decimal) String.Format("{0:n" & gK & "}", x)
-            ' Each line: its document's kind and number ..., quantity in, quantity out.
-            Dim a1 = redovi.Where(Function(r) r.Contains(kol(10D)) OrElse r.Contains(kol(4D))).ToList()
-            Assert.Equal(3, redovi.Where(Function(r) r.Contains(kol(10D)) OrElse r.Contains(kol(20D)) OrElse r.Contains(kol(4D))).Count())
-            Assert.Contains(redovi, Function(r) r.Contains(kol(20D)))
-            Assert.Contains(redovi, Function(r) r.Contains(kol(4D)) AndAlso r.Contains("000001"))
+            ' Each line as printed: number, kind, document ..., quantity in (12th from the end) ..., quantity out (6th from the end) ...
+            Dim stavke = redovi.Where(Function(r) r.Length > 20 AndAlso {"61", "21"}.Contains(r(1))).Select(Function(r) String.Join("|", r(1), r(2), r(r.Length - 12), r(r.Length - 6))).ToArray()
+            Assert.Equal({"61|1|" & kol(10) & "|" & kol(0), "21|000001|" & kol(0) & "|" & kol(4), "61|1|" & kol(20) & "|" & kol(0)}, stavke)
+            ' The articles' headers: A1 with its name.
+            Assert.Contains(redovi, Function(r) r(0) = "A1" AndAlso r(1) = "Mlijeko")
             ZatvoriPoruke(Sub() k.Close())
         End Using
     End Sub
 
     ' The stock list from the VP page: with no group ticked it warns; for warehouse 1 today it lists A1 with 6 (10 in,
-    ' 4 out) and A2 with 20, each with its value at the purchase price.
+    ' 4 out) and A2 with 20, each with its value (in less out) at the price the screen proposes.
     <Fact>
     Public Sub StockListShowsEachArticlesInLessOut()
         Dokumenti()
@@ -245,11 +244,11 @@ Public Class JobsUpitRobnoTests
             izbor.SelectRow(0, True)
             Dim redovi = Ispisano(l.btnPrintaj)
             Dim kol = Function(x As Decimal) String.Format("{0:n" & gK & "}", x)
-            Dim a1 = redovi.Single(Function(r) r.Contains("A1"))
-            Dim a2 = redovi.Single(Function(r) r.Contains("A2"))
-            Assert.Contains("Mlijeko", a1)
-            Assert.Contains(kol(6D), a1)
-            Assert.Contains(kol(20D), a2)
+            ' Code, catalogue number, name, price, stock, value (at the screen's retail price: A1 in 17.10, out 9.36).
+            Dim a1 = redovi.Single(Function(r) r(0) = "A1")
+            Dim a2 = redovi.Single(Function(r) r(0) = "A2")
+            Assert.Equal({"Mlijeko", kol(6), FormatNumber(7.74, 2)}, {a1(2), a1(4), a1(5)})
+            Assert.Equal({"Hljeb", kol(20), FormatNumber(17, 2)}, {a2(2), a2(4), a2(5)})
             ZatvoriPoruke(Sub() l.Close())
         End Using
     End Sub
