@@ -1,12 +1,14 @@
 ' Stand-in cloud server: the goods inquiries worked out from the goods documents kept in Roba.vb (family "Robno",
 ' tblRMZag / tblRMSta): the articles' card (Report_KarticeRM: each line of the chosen articles and warehouses in the
 ' period, with its document) and the stock list (Report_LagerLista: each article's quantity in, less out, in the
-' warehouse up to the day, with its value at the chosen price).
+' warehouse up to the day, with its value at the chosen price) and the documents' turnover (Report_PrometFakturaByte,
+' ..._PoDanima, Report_PrometKalkulacijaByte: each invoice, pro-forma or calculation of the warehouses in the period with
+' its lines' sums).
 Partial Public Class Store
 
     ''' <summary>The answer of a goods inquiry, or Nothing for any other operation.</summary>
     Private Function RobniUpiti(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
-        If op.Contract <> "ICloudRM" OrElse Not {"Report_KarticeRM", "Report_LagerLista"}.Contains(op.Name) Then Return Nothing
+        If Not {"Report_KarticeRM", "Report_LagerLista", "Report_PrometFakturaByte", "Report_PrometFakturaByte_PoDanima", "Report_PrometKalkulacijaByte"}.Contains(op.Name) Then Return Nothing
         SyncLock _lock
             Dim artikli = Redovi(Kept(firma, "Artikli", False))
             Dim grupe = Redovi(Kept(firma, "GrupeArtikala", False))
@@ -46,6 +48,48 @@ Partial Public Class Store
                     Next
                     t.Rows.Add(r)
                 Next
+            ElseIf op.Name.StartsWith("Report_Promet") Then
+                ' The documents' kind: invoices 2x, pro-formas 3x, calculations 6x (x: the warehouse's kind).
+                Dim vrsta = If(op.Name = "Report_PrometKalkulacijaByte", 6, If(CBool(ulaz("isFakture")), 2, 3))
+                Dim sklad = Convert.ToString(ulaz("NizSkladista")).Split(","c).Select(Function(x) x.Trim()).ToList()
+                Dim partneri = Convert.ToString(ulaz("NizPartnera_PLU")).Split(","c).Select(Function(x) x.Trim()).Where(Function(x) x <> "").ToList()
+                Dim od = CDate(ulaz("OdDat")).Date, doDat = CDate(ulaz("DoDat")).Date
+                Dim obrJed = Redovi(Kept(firma, "ObrJed", False))
+                Dim partner = Redovi(Kept(firma, "Partneri", False))
+                For Each k In {"DOK", "PARTNER", "NALOG", "BF", "RMZ_PRIMALACOPIS"}
+                    t.Columns.Add(k)
+                Next
+                t.Columns.Add("RBR", GetType(Integer)) : t.Columns.Add("DATDOK", GetType(Date)) : t.Columns.Add("OJ_PLUKASE", GetType(Integer)) : t.Columns.Add("RMZ_VN", GetType(Integer))
+                For Each k In {"NV", "MV", "MARZAPOS", "VPV", "POPUSTV", "POREZV", "MPV"}
+                    t.Columns.Add(k, GetType(Decimal))
+                Next
+                Dim strana = If(vrsta = 6, "RMS_ULAZ", "RMS_IZLAZ")
+                For Each z In zaglavlja.Values.Where(Function(x) Not IsDBNull(polje(x, "RMZ_VD")) AndAlso CInt(x("RMZ_VD")) \ 10 = vrsta AndAlso sklad.Contains(Convert.ToString(x("RMZ_SKLADISTE"))) AndAlso
+                                                       Not IsDBNull(polje(x, "RMZ_DATDOK")) AndAlso CDate(x("RMZ_DATDOK")).Date >= od AndAlso CDate(x("RMZ_DATDOK")).Date <= doDat AndAlso
+                                                       (partneri.Count = 0 OrElse partneri.Contains(Convert.ToString(x("RMZ_PARTNER"))))).OrderBy(Function(x) CDate(x("RMZ_DATDOK"))).ThenBy(Function(x) CInt(x("RMZ_ID")))
+                    Dim s = stavke.Where(Function(x) Convert.ToString(x("RMZ_ID")) = Convert.ToString(z("RMZ_ID"))).ToList()
+                    Dim zbir = Function(k As String) s.Sum(Function(x) broj(x, k))
+                    Dim oj = obrJed.FirstOrDefault(Function(x) Convert.ToString(x("OJ_ID")) = Convert.ToString(polje(z, "RMZ_OBRJED")))
+                    Dim r = t.NewRow()
+                    r("RBR") = t.Rows.Count + 1 : r("DOK") = z("RMZ_DOK") : r("DATDOK") = z("RMZ_DATDOK") : r("BF") = polje(z, "RMZ_BF") : r("RMZ_PRIMALACOPIS") = polje(z, "RMZ_PRIMALACOPIS")
+                    r("PARTNER") = If(polje(partner.FirstOrDefault(Function(x) Convert.ToString(x("P_SIFRA")) = Convert.ToString(z("RMZ_PARTNER"))), "P_NAZIV"), polje(z, "RMZ_PARTNER"))
+                    Dim n As Integer
+                    Dim cijeli = Function(v As Object) If(Integer.TryParse(Convert.ToString(v), n), CObj(n), DBNull.Value)
+                    r("RMZ_VN") = cijeli(polje(z, "RMZ_VN")) : r("OJ_PLUKASE") = cijeli(If(IsDBNull(polje(oj, "OJ_PLUKASE")), polje(z, "RMZ_OBRJED"), oj("OJ_PLUKASE")))
+                    r("NALOG") = If(IsDBNull(r("RMZ_VN")), DBNull.Value, CObj(r("RMZ_VN") & "-" & Convert.ToString(z("RMZ_NALOG"))))
+                    r("NV") = zbir(strana & "NV") : r("MV") = zbir(strana & "MARZAV") : r("VPV") = zbir(strana & "VPV") : r("POREZV") = zbir(strana & "POREZV") : r("MPV") = zbir(strana & "MPV")
+                    r("POPUSTV") = zbir("RMS_POPUSTV") : r("MARZAPOS") = If(CDec(r("NV")) = 0, 0D, Math.Round(CDec(r("MV")) / CDec(r("NV")) * 100, 2))
+                    t.Rows.Add(r)
+                Next
+                t.TableName = "PrometFakturaDT"
+                ' The payments' recapitulation (by the same cost centre and posting kind): the payments are not kept here.
+                Dim placanja As New DataTable("NacinPlacanja")
+                placanja.Columns.Add("NACINPLACANJA") : placanja.Columns.Add("UPLATA", GetType(Decimal)) : placanja.Columns.Add("OJ_PLUKASE", GetType(Integer)) : placanja.Columns.Add("RMZ_VN", GetType(Integer))
+                Dim paket As New DataSet("Promet")
+                paket.Tables.Add(t) : paket.Tables.Add(placanja)
+                Dim ms As New IO.MemoryStream()
+                paket.WriteXml(ms, XmlWriteMode.WriteSchema)
+                Return Odgovor(op, New Dictionary(Of String, Object) From {{op.Name & "Result", ms.ToArray()}, {"IsZip", False}, {"sMessage", ""}})
             Else
                 ' One warehouse; the articles of the chosen groups (by group id; by manufacturer: all), up to the day.
                 Dim sklad = Convert.ToString(ulaz("Sklad")), naDan = CDate(ulaz("NaDan")).Date
@@ -71,9 +115,9 @@ Partial Public Class Store
                 t = t.DefaultView.ToTable()
                 t.TableName = "RobnoTablica"
             End If
-            Dim odgovor As New DataSet("RMIzvjestaji1")
-            odgovor.Tables.Add(t)
-            Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
+            Dim izvjestaj As New DataSet("RMIzvjestaji1")
+            izvjestaj.Tables.Add(t)
+            Return New Dictionary(Of String, Object) From {{"", izvjestaj}, {"sMessage", ""}}
         End SyncLock
     End Function
 

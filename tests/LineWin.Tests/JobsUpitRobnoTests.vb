@@ -54,7 +54,7 @@ Public Class JobsUpitRobnoTests
         pisi("Konta", "tblKonta", {"K_KONTO", "K_OPISKONTA", "K_TIPKONTA", "K_Aktivno"},
              {New Object() {"4320", "Dobavljaci u zemlji", "153", 1}, New Object() {"2700", "Ulazni PDV", "0", 1}, New Object() {"2110", "Kupci u zemlji", "152", 1}})
         pisi("Tarife", "tblTarife", {"TAR_BROJ", "TAR_NAZIV", "TAR_POSTO"}, {New Object() {"E", "PDV 17%", "17"}})
-        pisi("ObrJed", "tblObrJed", {"OJ_ID", "OJ_NAZIV", "OJ_Aktivno"}, {New Object() {"1", "Centrala", 1}})
+        pisi("ObrJed", "tblObrJed", {"OJ_ID", "OJ_NAZIV", "OJ_Aktivno", "OJ_PLUKASE"}, {New Object() {"1", "Centrala", 1, 1}})
         pisi("GrupeArtikala", "tblArtGrupe", {"AGP_ID", "AGP_NAZIV", "AGP_Aktivno"}, {New Object() {1, "Namirnice", 1}})
         pisi("Artikli", "tblArtikli", {"ART_SIFRA", "ART_NAZIV", "ART_JM", "ART_GRUPA", "ART_TARIFA", "ART_VRSTA", "ART_AKTIVNO", "ART_POS_PLUKASE"},
              {New Object() {"A1", "Mlijeko", "l", "1", "E", "346", "true", "1"}, New Object() {"A2", "Hljeb", "kom", "1", "E", "346", "true", "2"}})
@@ -250,6 +250,34 @@ Public Class JobsUpitRobnoTests
             Assert.Equal({"Mlijeko", kol(6), FormatNumber(7.74, 2)}, {a1(2), a1(4), a1(5)})
             Assert.Equal({"Hljeb", kol(20), FormatNumber(17, 2)}, {a2(2), a2(4), a2(5)})
             ZatvoriPoruke(Sub() l.Close())
+        End Using
+    End Sub
+
+    ' The documents' turnover of the VP page, one screen for its three items (the item gives the documents' kind): a
+    ' period that ends before it starts is refused with a warning; for this month with unposted documents (daily
+    ' processing), the invoices' item lists the invoice to K1 with its sums, the calculations' item the receipt from
+    ' D1, the pro-formas' item nothing.
+    <Fact>
+    Public Sub TurnoverItemsListTheirKindOfDocumentsOfThePeriod()
+        Dokumenti()
+        Using f As New MainForm
+            Dim h = f.Handle
+            For Each par In {Tuple.Create(CObj(f.btnVPPrometFaktura), {"000001|Kupac d.o.o.|" & FormatNumber(8, 2) & "|" & FormatNumber(9.36, 2)}),
+                             Tuple.Create(CObj(f.btnVPPrometKalkulacija), {"1|Dobavljac d.o.o.|" & FormatNumber(34.1, 2) & "|" & FormatNumber(34.1, 2)}),
+                             Tuple.Create(CObj(f.btnVPPrometPredracuna), New String() {})}
+                Dim p = Otvori(Of PrometFakturaUpitnaForm)(f, f.rpVP, par.Item1)
+                Ucitana(p)
+                p.dtOdDat.DateTime = Today.AddDays(1)
+                p.dtDoDat.DateTime = Today
+                Assert.Equal(1, ZatvoriPoruke(Sub() Klik(p.btnPrintaj)))
+                p.dtOdDat.DateTime = New Date(Today.Year, Today.Month, 1)
+                p.chkDnevna.Checked = True
+                Dim redovi = Ispisano(p.btnPrintaj)
+                ' Each document as printed: number, date, posting, partner, purchase value, margin ..., selling value, tax, retail value.
+                Assert.Equal(par.Item2, redovi.Where(Function(r) r.Length = 13 AndAlso r(2).Contains(CStr(Today.Year))).Select(Function(r) String.Join("|", r(1), r(5), r(10), r(12))).ToArray())
+                ZatvoriPoruke(Sub() p.Close())
+                p.Dispose()
+            Next
         End Using
     End Sub
 
