@@ -3,12 +3,13 @@
 ' period, with its document) and the stock list (Report_LagerLista: each article's quantity in, less out, in the
 ' warehouse up to the day, with its value at the chosen price) and the documents' turnover (Report_PrometFakturaByte,
 ' ..._PoDanima, Report_PrometKalkulacijaByte: each invoice, pro-forma or calculation of the warehouses in the period with
-' its lines' sums).
+' its lines' sums) and the articles' sales (Report_PrometArtikala: each article's invoiced quantity and values in the
+' warehouse in the period, by till).
 Partial Public Class Store
 
     ''' <summary>The answer of a goods inquiry, or Nothing for any other operation.</summary>
     Private Function RobniUpiti(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
-        If Not {"Report_KarticeRM", "Report_LagerLista", "Report_PrometFakturaByte", "Report_PrometFakturaByte_PoDanima", "Report_PrometKalkulacijaByte"}.Contains(op.Name) Then Return Nothing
+        If Not {"Report_KarticeRM", "Report_LagerLista", "Report_PrometFakturaByte", "Report_PrometFakturaByte_PoDanima", "Report_PrometKalkulacijaByte", "Report_PrometArtikala"}.Contains(op.Name) Then Return Nothing
         SyncLock _lock
             Dim artikli = Redovi(Kept(firma, "Artikli", False))
             Dim grupe = Redovi(Kept(firma, "GrupeArtikala", False))
@@ -47,6 +48,26 @@ Partial Public Class Store
                         r(k) = broj(s, k)
                     Next
                     t.Rows.Add(r)
+                Next
+            ElseIf op.Name = "Report_PrometArtikala" Then
+                ' The invoices' lines (kinds 2x; only the tills' receipts when SamoKasa is not negative) of the warehouse in the period.
+                Dim sklad = Convert.ToString(ulaz("Skladiste")), od = CDate(ulaz("OdDat")).Date, doDat = CDate(ulaz("DoDat")).Date
+                Dim samoKasa = CInt(ulaz("SamoKasa")) >= 0
+                For Each k In {"RMS_SIFRA", "ART_NAZIV", "ART_JM", "AGP_NAZIV", "RMZ_POS_KASA"}
+                    t.Columns.Add(k)
+                Next
+                For Each k In {"RMS_IZLAZ", "RMS_VPC", "RMS_MPC", "RMS_POPUSTV", "RMS_IZLAZMPV"}
+                    t.Columns.Add(k, GetType(Decimal))
+                Next
+                Dim prodaja = stavke.Where(Function(x) Convert.ToString(zag(x)("RMZ_SKLADISTE")) = sklad AndAlso Not IsDBNull(polje(zag(x), "RMZ_VD")) AndAlso CInt(zag(x)("RMZ_VD")) \ 10 = 2 AndAlso
+                                              datum(x) >= od AndAlso datum(x) <= doDat AndAlso (Not samoKasa OrElse Not IsDBNull(polje(zag(x), "RMZ_POS_KASA"))))
+                For Each g In prodaja.GroupBy(Function(x) Convert.ToString(x("RMS_SIFRA")) & "|" & Convert.ToString(polje(zag(x), "RMZ_POS_KASA"))).OrderBy(Function(x) x.Key)
+                    Dim a = artikal(g.First()("RMS_SIFRA"))
+                    Dim grupa = grupe.FirstOrDefault(Function(x) Convert.ToString(x("AGP_ID")) = Convert.ToString(polje(a, "ART_GRUPA")))
+                    Dim kolicina = g.Sum(Function(x) broj(x, "RMS_IZLAZ"))
+                    Dim vpv = g.Sum(Function(x) broj(x, "RMS_IZLAZVPV")), mpv = g.Sum(Function(x) broj(x, "RMS_IZLAZMPV"))
+                    t.Rows.Add(g.First()("RMS_SIFRA"), polje(a, "ART_NAZIV"), polje(a, "ART_JM"), polje(grupa, "AGP_NAZIV"), polje(zag(g.First()), "RMZ_POS_KASA"),
+                               kolicina, If(kolicina = 0, 0D, Math.Round(vpv / kolicina, 4)), If(kolicina = 0, 0D, Math.Round(mpv / kolicina, 4)), g.Sum(Function(x) broj(x, "RMS_POPUSTV")), mpv)
                 Next
             ElseIf op.Name.StartsWith("Report_Promet") Then
                 ' The documents' kind: invoices 2x, pro-formas 3x, calculations 6x (x: the warehouse's kind).

@@ -281,6 +281,25 @@ Public Class JobsUpitRobnoTests
         End Using
     End Sub
 
+    ' The articles' sales of the VP page: for the focused warehouse 1 and this month, A1 sold 4 on the invoice (its
+    ' selling price 2, its retail value 9.36); A2, only received, is not listed.
+    <Fact>
+    Public Sub ArticlesTurnoverShowsTheInvoicedQuantity()
+        Dokumenti()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim p = Otvori(Of RMPrometArtikalaUpitna)(f, f.rpVP, f.btnVPPrometArtikala)
+            Ucitana(p)
+            Assert.Equal(1S, CShort(p.GView.GetFocusedRowCellValue("SKL_ID")))
+            Dim redovi = Ispisano(p.btnPrintaj)
+            ' Code, name, quantity sold, discount, selling price, retail price, retail value.
+            Dim a1 = redovi.Single(Function(r) r(0) = "A1")
+            Assert.Equal({String.Format("{0:n" & gK & "}", 4D), FormatNumber(9.36, 2)}, {a1(2), a1(6)})
+            Assert.DoesNotContain(redovi, Function(r) r(0) = "A2")
+            ZatvoriPoruke(Sub() p.Close())
+        End Using
+    End Sub
+
     ' The card and the stock list of the VP, MP and PRO pages are one screen each: each item lists its page's warehouses
     ' (VP 1 and 4, MP 2, PRO 3).
     <Fact>
