@@ -300,18 +300,34 @@ Public Class JobsUpitRobnoTests
         End Using
     End Sub
 
-    ' The card and the stock list of the VP, MP and PRO pages are one screen each: each item lists its page's warehouses
-    ' (VP 1 and 4, MP 2, PRO 3).
+    ' The card, the stock list, the documents' turnover and the articles' sales of the VP, MP and PRO pages are one screen
+    ' each: each item lists its page's warehouses (VP 1 and 4, MP 2, PRO 3); the turnover's items are titled by their
+    ' kind of documents (invoices, calculations, pro-formas).
     <Fact>
     Public Sub InquiryItemsOfEachPageListTheirPagesWarehouses()
         Using f As New MainForm
             Dim h = f.Handle
-            For Each par In {Tuple.Create(CObj(f.rpVP), CObj(f.btnVPKarticeArtikala), "1,4"), Tuple.Create(CObj(f.rpMP), CObj(f.btnMPKarticeArtikala), "2"), Tuple.Create(CObj(f.rpPRO), CObj(f.btnPROKarticeArtikala), "3"),
-                             Tuple.Create(CObj(f.rpVP), CObj(f.btnVPLagerLista), "1,4"), Tuple.Create(CObj(f.rpMP), CObj(f.btnMPLagerLista), "2"), Tuple.Create(CObj(f.rpPRO), CObj(f.btnPROLagerLista), "3")}
+            Dim fakture = LR(1666), kalkulacije = LR(1668), predracuni = LR(76)
+            For Each par In {Tuple.Create(CObj(f.rpVP), CObj(f.btnVPKarticeArtikala), "1,4", ""), Tuple.Create(CObj(f.rpMP), CObj(f.btnMPKarticeArtikala), "2", ""), Tuple.Create(CObj(f.rpPRO), CObj(f.btnPROKarticeArtikala), "3", ""),
+                             Tuple.Create(CObj(f.rpVP), CObj(f.btnVPLagerLista), "1,4", ""), Tuple.Create(CObj(f.rpMP), CObj(f.btnMPLagerLista), "2", ""), Tuple.Create(CObj(f.rpPRO), CObj(f.btnPROLagerLista), "3", ""),
+                             Tuple.Create(CObj(f.rpVP), CObj(f.btnVPPrometArtikala), "1,4", ""), Tuple.Create(CObj(f.rpMP), CObj(f.btnMPPrometArtikala), "2", ""), Tuple.Create(CObj(f.rpPRO), CObj(f.btnPROPrometArtikala), "3", ""),
+                             Tuple.Create(CObj(f.rpMP), CObj(f.btnMPPrometFaktura), "2", fakture), Tuple.Create(CObj(f.rpPRO), CObj(f.btnPROPrometFaktura), "3", fakture),
+                             Tuple.Create(CObj(f.rpMP), CObj(f.btnMPPrometKalkulacija), "2", kalkulacije), Tuple.Create(CObj(f.rpPRO), CObj(f.btnPROPrometKalkulacija), "3", kalkulacije),
+                             Tuple.Create(CObj(f.rpMP), CObj(f.btnMPPrometPredracuna), "2", predracuni), Tuple.Create(CObj(f.rpPRO), CObj(f.btnPROPrometPredracuna), "3", predracuni)}
                 KlikniMeni(f, par.Item1, par.Item2)
                 Dim forma = f.MdiChildren.Single()
                 Ucitana(forma)
-                Dim pogled = If(TypeOf forma Is RMKarticeUpitnaForm, CType(forma, RMKarticeUpitnaForm).gvSkladista, CType(forma, RMLagerUpitnaForm).GView)
+                Dim pogled As DevExpress.XtraGrid.Views.Grid.GridView
+                If TypeOf forma Is RMKarticeUpitnaForm Then
+                    pogled = CType(forma, RMKarticeUpitnaForm).gvSkladista
+                ElseIf TypeOf forma Is RMLagerUpitnaForm Then
+                    pogled = CType(forma, RMLagerUpitnaForm).GView
+                ElseIf TypeOf forma Is RMPrometArtikalaUpitna Then
+                    pogled = CType(forma, RMPrometArtikalaUpitna).GView
+                Else
+                    pogled = CType(forma, PrometFakturaUpitnaForm).gvSkladista
+                    Assert.Equal(par.Item4, forma.Text)
+                End If
                 Assert.Equal(par.Item3, String.Join(",", Enumerable.Range(0, pogled.RowCount).Select(Function(i) Convert.ToString(pogled.GetRowCellValue(i, "SKL_ID"))).OrderBy(Function(x) x)))
                 ZatvoriPoruke(Sub() forma.Close())
                 forma.Dispose()
