@@ -306,7 +306,7 @@ Partial Class RMKartice
         Me.XrLabel28.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.Dot
         Me.XrLabel28.Borders = DevExpress.XtraPrinting.BorderSide.Left
         Me.XrLabel28.CanGrow = False
-        Me.XrLabel28.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "RobnoTablica.RMS_ULAZMPV", "{0:n2}")})
+        Me.XrLabel28.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "RobnoTablica.RMS_ULAZMARZAV", "{0:n2}")})
         Me.XrLabel28.Font = New System.Drawing.Font("Tahoma", 5.0!)
         Me.XrLabel28.LocationFloat = New DevExpress.Utils.PointFloat(611.2291!, 0.0!)
         Me.XrLabel28.Name = "XrLabel28"
@@ -1374,7 +1374,7 @@ Partial Class RMKartice
         Me.XrLabel21.Borders = CType(((DevExpress.XtraPrinting.BorderSide.Top Or DevExpress.XtraPrinting.BorderSide.Left) _
             Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
         Me.XrLabel21.CanGrow = False
-        Me.XrLabel21.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "RobnoTablica.RMS_ULAZMPV")})
+        Me.XrLabel21.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "RobnoTablica.RMS_ULAZMARZAV")})
         Me.XrLabel21.Font = New System.Drawing.Font("Tahoma", 5.0!)
         Me.XrLabel21.LocationFloat = New DevExpress.Utils.PointFloat(611.2286!, 0.0!)
         Me.XrLabel21.Name = "XrLabel21"
@@ -1605,7 +1605,7 @@ Partial Class RMKartice
         Me.XrLabel47.Borders = CType(((DevExpress.XtraPrinting.BorderSide.Top Or DevExpress.XtraPrinting.BorderSide.Left) _
             Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
         Me.XrLabel47.CanGrow = False
-        Me.XrLabel47.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "RobnoTablica.RMS_ULAZMPV")})
+        Me.XrLabel47.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "RobnoTablica.RMS_ULAZMARZAV")})
         Me.XrLabel47.Font = New System.Drawing.Font("Tahoma", 5.0!)
         Me.XrLabel47.LocationFloat = New DevExpress.Utils.PointFloat(611.2286!, 0.0!)
         Me.XrLabel47.Name = "XrLabel47"
@@ -1920,7 +1920,7 @@ Partial Class RMKartice
         Me.XrLabel22.Borders = CType(((DevExpress.XtraPrinting.BorderSide.Top Or DevExpress.XtraPrinting.BorderSide.Left) _
             Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
         Me.XrLabel22.CanGrow = False
-        Me.XrLabel22.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "RobnoTablica.RMS_ULAZMPV")})
+        Me.XrLabel22.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "RobnoTablica.RMS_ULAZMARZAV")})
         Me.XrLabel22.Font = New System.Drawing.Font("Tahoma", 5.0!)
         Me.XrLabel22.LocationFloat = New DevExpress.Utils.PointFloat(611.2286!, 0.0!)
         Me.XrLabel22.Name = "XrLabel22"

@@ -119,7 +119,7 @@ Partial Public Class Store
         If firma Is Nothing Then firma = ""
         ' A read of a family's zipped bytes (Materijal_PopulateGrid_Byte) reads the family (Materijal), unless the bytes' own family is kept.
         If porodica.EndsWith("_Byte", StringComparison.OrdinalIgnoreCase) AndAlso Kept(firma, porodica, False) Is Nothing Then porodica = porodica.Substring(0, porodica.Length - 5)
-        ' The goods inquiries worked out from those documents (Kartice.vb).
+        ' The goods inquiries, worked out from the goods documents that Roba.vb keeps (Kartice.vb).
         Dim upit = RobniUpiti(op, firma, ulaz)
         If upit IsNot Nothing Then Return upit
         ' The goods documents' headers and lines (Roba.vb).

@@ -219,9 +219,11 @@ Public Class JobsUpitRobnoTests
             k.rgVrsta.SelectedIndex = 1
             Dim redovi = Ispisano(k.btnPrintaj)
             Dim kol = Function(x As Decimal) String.Format("{0:n" & gK & "}", x)
-            ' Each line as printed: number, kind, document ..., quantity in (12th from the end) ..., quantity out (6th from the end) ...
-            Dim stavke = redovi.Where(Function(r) r.Length > 20 AndAlso {"61", "21"}.Contains(r(1))).Select(Function(r) String.Join("|", r(1), r(2), r(r.Length - 12), r(r.Length - 6))).ToArray()
-            Assert.Equal({"61|1|" & kol(10) & "|" & kol(0), "21|000001|" & kol(0) & "|" & kol(4), "61|1|" & kol(20) & "|" & kol(0)}, stavke)
+            ' Each line as printed: number, kind, document ..., quantity in (12th from the end), its purchase and margin values ..., quantity out (6th from the end) ...
+            Dim stavke = redovi.Where(Function(r) r.Length > 20 AndAlso {"61", "21"}.Contains(r(1))).Select(Function(r) String.Join("|", r(1), r(2), r(r.Length - 12), r(r.Length - 11), r(r.Length - 10), r(r.Length - 6))).ToArray()
+            Dim iznos = Function(x As Decimal) FormatNumber(x, 2)
+            Assert.Equal({"61|1|" & kol(10) & "|" & iznos(12) & "|" & iznos(5.1D) & "|" & kol(0), "21|000001|" & kol(0) & "|" & iznos(0) & "|" & iznos(0) & "|" & kol(4),
+                          "61|1|" & kol(20) & "|" & iznos(12) & "|" & iznos(5) & "|" & kol(0)}, stavke)
             ' The articles' headers: A1 with its name.
             Assert.Contains(redovi, Function(r) r(0) = "A1" AndAlso r(1) = "Mlijeko")
             ZatvoriPoruke(Sub() k.Close())
