@@ -1,6 +1,6 @@
 ' Stand-in cloud server: the goods inquiries worked out from the goods documents kept in Roba.vb (family "Robno",
 ' tblRMZag / tblRMSta): the articles' card (Report_KarticeRM: each line of the chosen articles and warehouses in the
-' period, with its document) and the stock list (Report_LagerLista: each article's quantity in, less out, in the
+' period, with its document; Report_KarticaRM: one article's in one warehouse from the day on) and the stock list (Report_LagerLista: each article's quantity in, less out, in the
 ' warehouse up to the day, with its value at the chosen price) and the documents' turnover (Report_PrometFakturaByte,
 ' ..._PoDanima, Report_PrometKalkulacijaByte: each invoice, pro-forma or calculation of the warehouses in the period with
 ' its lines' sums) and the articles' sales (Report_PrometArtikala: each article's invoiced quantity and values in the
@@ -9,7 +9,7 @@ Partial Public Class Store
 
     ''' <summary>The answer of a goods inquiry, or Nothing for any other operation.</summary>
     Private Function RobniUpiti(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
-        If Not {"Report_KarticeRM", "Report_LagerLista", "Report_PrometFakturaByte", "Report_PrometFakturaByte_PoDanima", "Report_PrometKalkulacijaByte", "Report_PrometArtikala"}.Contains(op.Name) Then Return Nothing
+        If Not {"Report_KarticeRM", "Report_KarticaRM", "Report_LagerLista", "Report_PrometFakturaByte", "Report_PrometFakturaByte_PoDanima", "Report_PrometKalkulacijaByte", "Report_PrometArtikala"}.Contains(op.Name) Then Return Nothing
         SyncLock _lock
             Dim artikli = Redovi(Kept(firma, "Artikli", False))
             Dim grupe = Redovi(Kept(firma, "GrupeArtikala", False))
@@ -24,12 +24,18 @@ Partial Public Class Store
             Dim zag = Function(s As DataRow) zaglavlja(Convert.ToString(s("RMZ_ID")))
             Dim datum = Function(s As DataRow) If(IsDBNull(polje(zag(s), "RMZ_DATDOK")), Date.MinValue, CDate(zag(s)("RMZ_DATDOK")).Date)
             Dim t As New DataTable("RobnoTablica")
-            If op.Name = "Report_KarticeRM" Then
-                ' The articles are named by their till PLU, the warehouses by id.
-                Dim plu = Convert.ToString(ulaz("NizSifriPlu")).Split(","c).Select(Function(x) x.Trim()).ToList()
+            If op.Name = "Report_KarticeRM" OrElse op.Name = "Report_KarticaRM" Then
+                ' The articles are named by their till PLU, the warehouses by id (one article's card: its code, its warehouse, from the day on).
+                Dim vrijednost = Function(k As String) If(ulaz.ContainsKey(k), ulaz(k), Nothing)
+                Dim plu = Convert.ToString(vrijednost("NizSifriPlu")).Split(","c).Select(Function(x) x.Trim()).ToList()
                 Dim sifre = artikli.Where(Function(a) plu.Contains(Convert.ToString(a("ART_POS_PLUKASE")))).Select(Function(a) Convert.ToString(a("ART_SIFRA"))).ToList()
-                Dim sklad = Convert.ToString(ulaz("NizSkladista")).Split(","c).Select(Function(x) x.Trim()).ToList()
-                Dim od = CDate(ulaz("OdDat")).Date, doDat = CDate(ulaz("DoDat")).Date
+                Dim sklad = Convert.ToString(vrijednost("NizSkladista")).Split(","c).Select(Function(x) x.Trim()).ToList()
+                Dim od = Date.MinValue, doDat = Date.MaxValue
+                If op.Name = "Report_KarticaRM" Then
+                    sifre = New List(Of String) From {Convert.ToString(ulaz("Sifra"))} : sklad = New List(Of String) From {Convert.ToString(ulaz("Skladiste"))} : od = CDate(ulaz("Datum")).Date
+                Else
+                    od = CDate(ulaz("OdDat")).Date : doDat = CDate(ulaz("DoDat")).Date
+                End If
                 For Each k In {"RMS_SIFRA", "ART_NAZIV", "SKL_NAZIV", "VDNaziv", "RMZ_DOK", "RMZ_VN", "RMZ_NALOG"}
                     t.Columns.Add(k)
                 Next

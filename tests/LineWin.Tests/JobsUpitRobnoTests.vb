@@ -302,6 +302,27 @@ Public Class JobsUpitRobnoTests
         End Using
     End Sub
 
+    ' One article's card from the VP page: without a code it warns; for A1 in warehouse 1 from the year's start its lines are the
+    ' receipt (10 in) and the invoice (4 out), its stock 6.
+    <Fact>
+    Public Sub ArticleCardShowsOneArticlesLines()
+        Dokumenti()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim k = Otvori(Of RMKarticaUpitnaForm)(f, f.rpVP, f.btnVPKarticaArtikla)
+            Ucitana(k)
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(k.btnPrintaj)))
+            ZatvoriPoruke(Sub() Unesi(k.txtSifra, "A1"))
+            Dim redovi = Ispisano(k.btnPrintaj)
+            Dim kol = Function(x As Decimal) String.Format("{0:n" & gK & "}", x)
+            ' Each line: kind, document, quantity in (12th from the end), quantity out (6th from the end); the footer's stock 10 - 4.
+            Assert.Equal({"61|1|" & kol(10) & "|" & kol(0), "21|000001|" & kol(0) & "|" & kol(4)},
+                         redovi.Where(Function(r) r.Length > 20 AndAlso {"61", "21"}.Contains(r(1))).Select(Function(r) String.Join("|", r(1), r(2), r(r.Length - 12), r(r.Length - 6))).ToArray())
+            Assert.Equal(kol(6), redovi.Single(Function(r) r(0) = LR(557)).ElementAt(6))
+            ZatvoriPoruke(Sub() k.Close())
+        End Using
+    End Sub
+
     ' The card, the stock list, the documents' turnover and the articles' sales of the VP, MP and PRO pages are one screen
     ' each: each item lists its page's warehouses (VP 1 and 4, MP 2, PRO 3); the turnover's items are titled by their
     ' kind of documents (invoices, calculations, pro-formas).
