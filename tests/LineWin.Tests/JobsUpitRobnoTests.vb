@@ -323,7 +323,7 @@ Public Class JobsUpitRobnoTests
         End Using
     End Sub
 
-    ' The card, the stock list, the documents' turnover and the articles' sales of the VP, MP and PRO pages are one screen
+    ' The cards, the stock list, the documents' turnover and the articles' sales of the VP, MP and PRO pages are one screen
     ' each: each item lists its page's warehouses (VP 1 and 4, MP 2, PRO 3); the turnover's items are titled by their
     ' kind of documents (invoices, calculations, pro-formas).
     <Fact>
@@ -332,6 +332,7 @@ Public Class JobsUpitRobnoTests
             Dim h = f.Handle
             Dim fakture = LR(1666), kalkulacije = LR(1668), predracuni = LR(76)
             For Each par In {Tuple.Create(CObj(f.rpVP), CObj(f.btnVPKarticeArtikala), "1,4", ""), Tuple.Create(CObj(f.rpMP), CObj(f.btnMPKarticeArtikala), "2", ""), Tuple.Create(CObj(f.rpPRO), CObj(f.btnPROKarticeArtikala), "3", ""),
+                             Tuple.Create(CObj(f.rpMP), CObj(f.btnMPKarticaArtikla), "2", ""), Tuple.Create(CObj(f.rpPRO), CObj(f.btnPROKarticaArtikla), "3", ""),
                              Tuple.Create(CObj(f.rpVP), CObj(f.btnVPLagerLista), "1,4", ""), Tuple.Create(CObj(f.rpMP), CObj(f.btnMPLagerLista), "2", ""), Tuple.Create(CObj(f.rpPRO), CObj(f.btnPROLagerLista), "3", ""),
                              Tuple.Create(CObj(f.rpVP), CObj(f.btnVPPrometArtikala), "1,4", ""), Tuple.Create(CObj(f.rpMP), CObj(f.btnMPPrometArtikala), "2", ""), Tuple.Create(CObj(f.rpPRO), CObj(f.btnPROPrometArtikala), "3", ""),
                              Tuple.Create(CObj(f.rpMP), CObj(f.btnMPPrometFaktura), "2", fakture), Tuple.Create(CObj(f.rpPRO), CObj(f.btnPROPrometFaktura), "3", fakture),
@@ -345,6 +346,8 @@ Public Class JobsUpitRobnoTests
                     pogled = CType(forma, RMKarticeUpitnaForm).gvSkladista
                 ElseIf TypeOf forma Is RMLagerUpitnaForm Then
                     pogled = CType(forma, RMLagerUpitnaForm).GView
+                ElseIf TypeOf forma Is RMKarticaUpitnaForm Then
+                    pogled = CType(forma, RMKarticaUpitnaForm).GView
                 ElseIf TypeOf forma Is RMPrometArtikalaUpitna Then
                     pogled = CType(forma, RMPrometArtikalaUpitna).GView
                 Else
