@@ -1,6 +1,6 @@
 ' Stand-in cloud server: the goods inquiries worked out from the goods documents kept in Roba.vb (family "Robno",
 ' tblRMZag / tblRMSta): the articles' card (Report_KarticeRM: each line of the chosen articles and warehouses in the
-' period, with its document; Report_KarticaRM: one article's in one warehouse from the day on) and the stock list (Report_LagerLista: each article's quantity in, less out, in the
+' period, with its document; Report_KarticaRM, ...Simple: one article's in one warehouse from the day on) and the stock list (Report_LagerLista: each article's quantity in, less out, in the
 ' warehouse up to the day, with its value at the chosen price) and the documents' turnover (Report_PrometFakturaByte,
 ' ..._PoDanima, Report_PrometKalkulacijaByte: each invoice, pro-forma or calculation of the warehouses in the period with
 ' its lines' sums) and the articles' sales (Report_PrometArtikala: each article's invoiced quantity and values in the
@@ -9,7 +9,7 @@ Partial Public Class Store
 
     ''' <summary>The answer of a goods inquiry, or Nothing for any other operation.</summary>
     Private Function RobniUpiti(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
-        If Not {"Report_KarticeRM", "Report_KarticaRM", "Report_LagerLista", "Report_PrometFakturaByte", "Report_PrometFakturaByte_PoDanima", "Report_PrometKalkulacijaByte", "Report_PrometArtikala"}.Contains(op.Name) Then Return Nothing
+        If Not {"Report_KarticeRM", "Report_KarticaRM", "Report_KarticaRMSimple", "Report_LagerLista", "Report_PrometFakturaByte", "Report_PrometFakturaByte_PoDanima", "Report_PrometKalkulacijaByte", "Report_PrometArtikala"}.Contains(op.Name) Then Return Nothing
         SyncLock _lock
             Dim artikli = Redovi(Kept(firma, "Artikli", False))
             Dim grupe = Redovi(Kept(firma, "GrupeArtikala", False))
@@ -23,15 +23,17 @@ Partial Public Class Store
             Dim stavke = If(robno IsNot Nothing AndAlso robno.Tables.Contains("tblRMSta"), robno.Tables("tblRMSta").Rows.Cast(Of DataRow)().Where(Function(s) zaglavlja.ContainsKey(Convert.ToString(s("RMZ_ID")))), Enumerable.Empty(Of DataRow)())
             Dim zag = Function(s As DataRow) zaglavlja(Convert.ToString(s("RMZ_ID")))
             Dim datum = Function(s As DataRow) If(IsDBNull(polje(zag(s), "RMZ_DATDOK")), Date.MinValue, CDate(zag(s)("RMZ_DATDOK")).Date)
+            ' A pro-forma's lines (kinds 3x) move no stock: the cards and the stock list leave them out (the simple card takes them when asked).
+            Dim predracun = Function(s As DataRow) Not IsDBNull(polje(zag(s), "RMZ_VD")) AndAlso CInt(zag(s)("RMZ_VD")) \ 10 = 3
             Dim t As New DataTable("RobnoTablica")
-            If op.Name = "Report_KarticeRM" OrElse op.Name = "Report_KarticaRM" Then
+            If op.Name.StartsWith("Report_Kartic") Then
                 ' The articles are named by their till PLU, the warehouses by id (one article's card: its code, its warehouse, from the day on).
                 Dim vrijednost = Function(k As String) If(ulaz.ContainsKey(k), ulaz(k), Nothing)
                 Dim plu = Convert.ToString(vrijednost("NizSifriPlu")).Split(","c).Select(Function(x) x.Trim()).ToList()
                 Dim sifre = artikli.Where(Function(a) plu.Contains(Convert.ToString(a("ART_POS_PLUKASE")))).Select(Function(a) Convert.ToString(a("ART_SIFRA"))).ToList()
                 Dim sklad = Convert.ToString(vrijednost("NizSkladista")).Split(","c).Select(Function(x) x.Trim()).ToList()
                 Dim od = Date.MinValue, doDat = Date.MaxValue
-                If op.Name = "Report_KarticaRM" Then
+                If op.Name <> "Report_KarticeRM" Then
                     sifre = New List(Of String) From {Convert.ToString(ulaz("Sifra"))} : sklad = New List(Of String) From {Convert.ToString(ulaz("Skladiste"))} : od = CDate(ulaz("Datum")).Date
                 Else
                     od = CDate(ulaz("OdDat")).Date : doDat = CDate(ulaz("DoDat")).Date
@@ -44,7 +46,9 @@ Partial Public Class Store
                 For Each k In iznosi
                     t.Columns.Add(k, GetType(Decimal))
                 Next
-                For Each s In stavke.Where(Function(x) sifre.Contains(Convert.ToString(x("RMS_SIFRA"))) AndAlso sklad.Contains(Convert.ToString(zag(x)("RMZ_SKLADISTE"))) AndAlso datum(x) >= od AndAlso datum(x) <= doDat).OrderBy(Function(x) datum(x)).ThenBy(Function(x) CInt(x("RMS_ID")))
+                ' The simple card: its price kind (0 purchase, 1 selling, 2 retail; 3 to 5 the same with the pro-formas).
+                Dim cijena = If(op.Name = "Report_KarticaRMSimple", CInt(ulaz("VrstaCijene")), 0)
+                For Each s In stavke.Where(Function(x) sifre.Contains(Convert.ToString(x("RMS_SIFRA"))) AndAlso sklad.Contains(Convert.ToString(zag(x)("RMZ_SKLADISTE"))) AndAlso datum(x) >= od AndAlso datum(x) <= doDat AndAlso (cijena >= 3 OrElse Not predracun(x))).OrderBy(Function(x) datum(x)).ThenBy(Function(x) CInt(x("RMS_ID")))
                     Dim z = zag(s)
                     Dim r = t.NewRow()
                     r("RBR") = t.Rows.Count + 1 : r("RMS_SIFRA") = s("RMS_SIFRA") : r("ART_NAZIV") = polje(artikal(s("RMS_SIFRA")), "ART_NAZIV")
@@ -53,6 +57,14 @@ Partial Public Class Store
                     For Each k In iznosi
                         r(k) = broj(s, k)
                     Next
+                    ' The simple card's columns: the line's change of stock (RMS_ULAZNV) and of value (RMS_IZLAZNV), its value in
+                    ' (RMS_ULAZMPV) and out (RMS_IZLAZMPV) and its price, at the price kind.
+                    If op.Name = "Report_KarticaRMSimple" Then
+                        Dim vrsta = {"NV", "VPV", "MPV"}(cijena Mod 3)
+                        r("RMS_MPC") = broj(s, {"RMS_NC", "RMS_VPC", "RMS_MPC"}(cijena Mod 3))
+                        r("RMS_ULAZMPV") = broj(s, "RMS_ULAZ" & vrsta) : r("RMS_IZLAZMPV") = broj(s, "RMS_IZLAZ" & vrsta)
+                        r("RMS_ULAZNV") = broj(s, "RMS_ULAZ") - broj(s, "RMS_IZLAZ") : r("RMS_IZLAZNV") = CDec(r("RMS_ULAZMPV")) - CDec(r("RMS_IZLAZMPV"))
+                    End If
                     t.Rows.Add(r)
                 Next
             ElseIf op.Name = "Report_PrometArtikala" Then
@@ -127,7 +139,7 @@ Partial Public Class Store
                     t.Columns.Add(k)
                 Next
                 t.Columns.Add("RMS_ULAZ", GetType(Decimal)) : t.Columns.Add("RMS_NC", GetType(Decimal)) : t.Columns.Add("RMS_ULAZNV", GetType(Decimal))
-                Dim poArtiklu = stavke.Where(Function(x) Convert.ToString(zag(x)("RMZ_SKLADISTE")) = sklad AndAlso datum(x) <= naDan).GroupBy(Function(x) Convert.ToString(x("RMS_SIFRA")))
+                Dim poArtiklu = stavke.Where(Function(x) Convert.ToString(zag(x)("RMZ_SKLADISTE")) = sklad AndAlso datum(x) <= naDan AndAlso Not predracun(x)).GroupBy(Function(x) Convert.ToString(x("RMS_SIFRA")))
                 For Each g In poArtiklu
                     Dim a = artikal(g.Key)
                     Dim grupa = grupe.FirstOrDefault(Function(x) Convert.ToString(x("AGP_ID")) = Convert.ToString(polje(a, "ART_GRUPA")))

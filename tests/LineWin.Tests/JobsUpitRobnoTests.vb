@@ -303,7 +303,7 @@ Public Class JobsUpitRobnoTests
     End Sub
 
     ' One article's card from the VP page: without a code it warns; for A1 in warehouse 1 from the year's start its lines are the
-    ' receipt (10 in) and the invoice (4 out), its stock 6.
+    ' receipt (10 in) and the invoice (4 out), its stock 6; the simple card of the same shows the running stock 10, 6.
     <Fact>
     Public Sub ArticleCardShowsOneArticlesLines()
         Dokumenti()
@@ -320,6 +320,15 @@ Public Class JobsUpitRobnoTests
                          redovi.Where(Function(r) r.Length > 20 AndAlso {"61", "21"}.Contains(r(1))).Select(Function(r) String.Join("|", r(1), r(2), r(r.Length - 12), r(r.Length - 6))).ToArray())
             Assert.Equal(kol(6), redovi.Single(Function(r) r(0) = LR(557)).ElementAt(6))
             ZatvoriPoruke(Sub() k.Close())
+            ' The simple card of the same article (at its proposed purchase price).
+            Dim s = Otvori(Of RMKarticaUpitnaForm)(f, f.rpVP, f.btnVPKarticaArtiklaSimple)
+            Ucitana(s)
+            ZatvoriPoruke(Sub() Unesi(s.txtSifra, "A1"))
+            redovi = Ispisano(s.btnPrintaj)
+            ' Kind, document, in, out, the running stock; the running value at purchase price (12.00 in, 4.00 out).
+            Assert.Equal({"61|1|" & kol(10) & "|" & kol(0) & "|" & kol(10) & "|" & FormatNumber(12, 2), "21|000001|" & kol(0) & "|" & kol(4) & "|" & kol(6) & "|" & FormatNumber(8, 2)},
+                         redovi.Where(Function(r) {"61", "21"}.Contains(r(0))).Select(Function(r) String.Join("|", r(0), r(1), r(4), r(5), r(6), r(r.Length - 1))).ToArray())
+            ZatvoriPoruke(Sub() s.Close())
         End Using
     End Sub
 
