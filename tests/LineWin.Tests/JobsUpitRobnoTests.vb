@@ -342,6 +342,7 @@ Public Class JobsUpitRobnoTests
             Dim fakture = LR(1666), kalkulacije = LR(1668), predracuni = LR(76)
             For Each par In {Tuple.Create(CObj(f.rpVP), CObj(f.btnVPKarticeArtikala), "1,4", ""), Tuple.Create(CObj(f.rpMP), CObj(f.btnMPKarticeArtikala), "2", ""), Tuple.Create(CObj(f.rpPRO), CObj(f.btnPROKarticeArtikala), "3", ""),
                              Tuple.Create(CObj(f.rpMP), CObj(f.btnMPKarticaArtikla), "2", ""), Tuple.Create(CObj(f.rpPRO), CObj(f.btnPROKarticaArtikla), "3", ""),
+                             Tuple.Create(CObj(f.rpMP), CObj(f.btnMPKarticaArtiklaSimple), "2", ""), Tuple.Create(CObj(f.rpPRO), CObj(f.btnPROKarticaArtiklaSimple), "3", ""),
                              Tuple.Create(CObj(f.rpVP), CObj(f.btnVPLagerLista), "1,4", ""), Tuple.Create(CObj(f.rpMP), CObj(f.btnMPLagerLista), "2", ""), Tuple.Create(CObj(f.rpPRO), CObj(f.btnPROLagerLista), "3", ""),
                              Tuple.Create(CObj(f.rpVP), CObj(f.btnVPPrometArtikala), "1,4", ""), Tuple.Create(CObj(f.rpMP), CObj(f.btnMPPrometArtikala), "2", ""), Tuple.Create(CObj(f.rpPRO), CObj(f.btnPROPrometArtikala), "3", ""),
                              Tuple.Create(CObj(f.rpMP), CObj(f.btnMPPrometFaktura), "2", fakture), Tuple.Create(CObj(f.rpPRO), CObj(f.btnPROPrometFaktura), "3", fakture),
