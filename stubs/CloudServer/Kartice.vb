@@ -1,10 +1,10 @@
 ' Stand-in cloud server: the goods inquiries worked out from the goods documents kept in Roba.vb (family "Robno",
 ' tblRMZag / tblRMSta): the articles' card (Report_KarticeRM: each line of the chosen articles and warehouses in the
-' period, with its document; Report_KarticaRM, ...Simple: one article's in one warehouse from the day on) and the stock list (Report_LagerLista: each article's quantity in, less out, in the
-' warehouse up to the day, with its value at the chosen price) and the documents' turnover (Report_PrometFakturaByte,
-' ..._PoDanima, Report_PrometKalkulacijaByte: each invoice, pro-forma or calculation of the warehouses in the period with
-' its lines' sums) and the articles' sales (Report_PrometArtikala: each article's invoiced quantity and values in the
-' warehouse in the period, by till).
+' period, with its document; Report_KarticaRM, ...Simple: one article's in one warehouse from the day on), the stock
+' list (Report_LagerLista: each article's quantity in, less out, in the warehouse up to the day, with its value at the
+' chosen price), the documents' turnover (Report_PrometFakturaByte, ..._PoDanima, Report_PrometKalkulacijaByte: each
+' invoice, pro-forma or calculation of the warehouses in the period with its lines' sums) and the articles' sales
+' (Report_PrometArtikala: each article's invoiced quantity and values in the warehouse in the period, by till).
 Partial Public Class Store
 
     ''' <summary>The answer of a goods inquiry, or Nothing for any other operation.</summary>
