@@ -142,6 +142,9 @@ Partial Public Class Store
             Dim ss = SSDnevnik(op, firma, ulaz)
             If ss IsNot Nothing Then Return ss
         End If
+        ' The goods inquiries, worked out from the goods documents that Roba.vb keeps (Kartice.vb).
+        Dim upit = RobniUpiti(op, firma, ulaz)
+        If upit IsNot Nothing Then Return upit
         ' The goods documents' headers and lines (Roba.vb).
         Dim roba = Robno(op, firma, ulaz)
         If roba IsNot Nothing Then Return roba
