@@ -103,7 +103,7 @@ Partial Public Class RadniNalogForm
     Dim myOldVrijednost As Decimal 'zbog DDC pri promeni jedinice mere
     Dim clSta As classRMSta
     Dim myArtikalStruktura As ArtikalStruktura
-    Dim xDTGodine As DataTable
+    Dim xDTGodine As New DataTable("Godine")
     ''' <summary>
     ''' The same thread rules apply here. Create a new Thread for each run, and let the table it
     ''' fills reach the UI only after the thread has finished and the call is back on the UI thread.

@@ -19,7 +19,7 @@ Partial Public Class Store
                              Return v
                          End Function
         If op.Contract = "ICloudRM" AndAlso (op.Name = "LoadZag" OrElse op.Name = "LoadSta") Then
-        ElseIf Not {"SaveZag", "SaveSta", "Nivelacija_Nova", "Inventura_Nova", "InventuraPeriodicna_Nova"}.Concat(RobnaZaglavlja).Concat(RobneStavke).Contains(op.Name) Then
+        ElseIf Not {"SaveZag", "SaveSta", "Nivelacija_Nova", "Inventura_Nova", "InventuraPeriodicna_Nova"}.Concat(RobnaZaglavlja).Concat(RobneStavke).Concat(RadniNaloziOperacije).Contains(op.Name) Then
             Return Nothing
         End If
         ' A till's receipt (CloudRMPOS SaveZag) sends tables, not the header object (Store.vb keeps it).
@@ -46,7 +46,8 @@ Partial Public Class Store
                     Dim postojeci = t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) CInt(r(kljuc)) = novo)
                     If postojeci IsNot Nothing Then t.Rows.Remove(postojeci)
                     t.Rows.Add(red)
-                    Return Odgovor(op, New Dictionary(Of String, Object) From {{"newID", novo}, {"oldID", staro}})
+                    Dim nalogOtac = If(op.Name = "SaveZag", ProizvodiNaloga(ds, red, vrijednost("xDT")), "")
+                    Return Odgovor(op, New Dictionary(Of String, Object) From {{"newID", novo}, {"oldID", staro}, {"sOdgovor", nalogOtac}})
                 Case "Nivelacija_Nova", "Inventura_Nova", "InventuraPeriodicna_Nova"
                     Dim skladiste = CInt(vrijednost("Skladiste"))
                     Dim vd = CInt(If(vrijednost("VD"), 0))
@@ -77,6 +78,8 @@ Partial Public Class Store
                     Next
                     Return New Dictionary(Of String, Object) From {{"", id}, {"sMessage", ""}}
             End Select
+            Dim nalog = RadniNalog(op, ds, vrijednost)
+            If nalog IsNot Nothing Then Return nalog
             Dim zaglavlja = RobnaZaglavlja.Contains(op.Name) OrElse op.Name = "LoadZag"
             If Not zaglavlja AndAlso Not RobneStavke.Contains(op.Name) AndAlso op.Name <> "LoadSta" Then Return Nothing
             Dim izvor = RobnaTabela(ds, If(zaglavlja, "tblRMZag", "tblRMSta"))
