@@ -79,7 +79,7 @@ Partial Public Class ReversiForm
     Private myArtikalStruktura As ArtikalStruktura
 
     ' kreira se dataTable kao rjesenje problema. Internio se tuku H, S K, a prikazuje se godina kol.
-    Private xDTGodine As DataTable
+    Private xDTGodine As New DataTable("Godine")
     ''' <summary>
     ''' Code running on this thread must not change the form's controls directly. Windows Forms
     ''' controls may only be changed on the thread that created them, through Invoke or BeginInvoke.

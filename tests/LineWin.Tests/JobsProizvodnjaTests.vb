@@ -100,6 +100,13 @@ Public Class JobsProizvodnjaTests
         Return If(e.Cancel, -1, n)
     End Function
 
+    ' The screen's header list as its last load left it (the load runs on a thread of its own and binds on the screen's).
+    Private Shared Function Ucitan(ByVal forma As Form) As Boolean
+        Dim polje = Function(ime As String) forma.GetType().GetField(ime, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(forma)
+        Dim grid = CType(forma.GetType().GetField("_GCZag", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(forma), DevExpress.XtraGrid.GridControl)
+        Return SacekajDok(Function() polje("dtZag") IsNot Nothing AndAlso grid.DataSource Is polje("dtZag") AndAlso (polje("populateThread") Is Nothing OrElse Not CType(polje("populateThread"), Threading.Thread).IsAlive))
+    End Function
+
     ' The product dialog a work order opens (modal): each code and quantity typed, then its save.
     Private Shared Function Proizvodi(ByVal otvori As Action, ByVal sifra As String, ByVal kolicina As Decimal) As Integer
         Dim upisano = 0
@@ -163,9 +170,7 @@ Public Class JobsProizvodnjaTests
             Dim h = f.Handle
             Dim r = Otvori(Of RadniNalogForm)(f, f.rpPRO, f.btnPRORadniNalozi)
             Ucitana(r)
-            Assert.True(SacekajDok(Function() r.GCZag.DataSource IsNot Nothing))
-            ' The warehouse tree's first focus loads the list once more.
-            Sacekaj(10)
+            Assert.True(Ucitan(r))
             ZatvoriPoruke(Sub() Klik(r.btnNovoZaglavlje))
             r.LookUpSkladistaNa.EditValue = 3S
             Assert.Equal(1, ZatvoriPoruke(Sub() Klik(r.btnSnimiZag)))
@@ -175,7 +180,8 @@ Public Class JobsProizvodnjaTests
             r.txtBroj.Text = "1"
             Assert.Equal(0, Tekstovi(Sub() Klik(r.btnSnimiZag)))
             Assert.True(SacekajDok(Function() r.GVZag.RowCount = 1 AndAlso CInt(r.GVZag.GetFocusedRowCellValue(r.colRMZ_ID)) > 0))
-            Sacekaj(10)
+            ' The saved order's products, which the screen then asks the server for (the lines' product lookup).
+            Assert.True(SacekajDok(Function() r.LookUpZaSifru.Properties.DataSource IsNot Nothing AndAlso CType(r.LookUpZaSifru.Properties.DataSource, DataTable).Rows.Count = 2))
             ZatvoriPoruke(Sub() r.Close())
         End Using
         Using f As New MainForm
@@ -188,6 +194,107 @@ Public Class JobsProizvodnjaTests
             Assert.Equal({"A1", "A2"}, Enumerable.Range(0, 2).Select(Function(i) CStr(r.GVArtikli.GetRowCellValue(i, r.colRMS_SIFRA2))).OrderBy(Function(x) x).ToArray())
             ZatvoriPoruke(Sub() Klik(r.btnOtkaziZag))
             ZatvoriPoruke(Sub() r.Close())
+        End Using
+    End Sub
+
+    ' An auxiliary document: the header with no title is refused with a warning; with its title it saves and gets its
+    ' server id; two lines (A1 2, A2 3) save; a new screen's reload lists the document and its two lines.
+    <Fact>
+    Public Sub PomocniDokumentSavesTwoLinesAndWarnsOfNoTitle()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim p = Otvori(Of PomocniDokumentiForm)(f, f.rpPRO, f.btnPROPomDok)
+            Ucitana(p)
+            Assert.True(Ucitan(p))
+            ZatvoriPoruke(Sub() Klik(p.btnNovoZaglavlje))
+            p.txtBroj.Text = "1"
+            Assert.Equal(1, Tekstovi(Sub() Klik(p.btnSnimiZag)))
+            p.txtNaslov.Text = "Popis za proizvodnju"
+            Assert.Equal(0, Tekstovi(Sub() Klik(p.btnSnimiZag)))
+            Assert.True(SacekajDok(Function() p.GVZag.RowCount = 1 AndAlso CInt(p.GVZag.GetFocusedRowCellValue(p.colPZ_ID)) > 0))
+            For Each s In {({"A1", 2D}), ({"A2", 3D})}
+                Assert.Equal(0, Tekstovi(Sub() Klik(p.btnNovaStavka)))
+                Assert.Equal(0, Unesi(p.txtSifra, s(0)))
+                p.ceKolicina.EditValue = s(1)
+                Assert.Equal(0, Tekstovi(Sub() Klik(p.btnSnimiSta)))
+            Next
+            Assert.True(SacekajDok(Function() p.GVSta.RowCount = 2 AndAlso Enumerable.Range(0, 2).All(Function(i) CInt(p.GVSta.GetRowCellValue(i, p.colPS_ID)) > 0)))
+            ZatvoriPoruke(Sub() Klik(p.btnOtkaziSta))
+            ZatvoriPoruke(Sub() p.Close())
+        End Using
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim p = Otvori(Of PomocniDokumentiForm)(f, f.rpPRO, f.btnPROPomDok)
+            Ucitana(p)
+            Assert.True(SacekajDok(Function() p.GVZag.RowCount = 1))
+            Assert.Equal("Popis za proizvodnju", p.GVZag.GetFocusedRowCellValue(p.colPZ_NASLOV))
+            Assert.True(SacekajDok(Function() p.GVSta.RowCount = 2))
+            Dim a2 = p.GVSta.LocateByValue(0, p.colPS_SIFRA, "A2")
+            Assert.Equal(3D, CDec(p.GVSta.GetRowCellValue(a2, p.colPS_KOLICINA)))
+            ZatvoriPoruke(Sub() p.Close())
+        End Using
+    End Sub
+
+    ' A reversal (goods lent out) in production warehouse 3: a line with no quantity is refused with a warning; two
+    ' lines (A1 4, A2 1) save; a new screen's reload lists the reversal and its two lines.
+    <Fact>
+    Public Sub ReversSavesTwoLinesAndWarnsOfNoQuantity()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim r = Otvori(Of ReversiForm)(f, f.rpPRO, f.btnPROReversi)
+            Ucitana(r)
+            Assert.True(Ucitan(r))
+            ZatvoriPoruke(Sub() Klik(r.btnNovoZaglavlje))
+            r.txtBroj.Text = "1"
+            Assert.Equal(0, Tekstovi(Sub() Klik(r.btnSnimiZag)))
+            Assert.True(SacekajDok(Function() r.GVZag.RowCount = 1 AndAlso CInt(r.GVZag.GetFocusedRowCellValue(r.colREZ_ID)) > 0))
+            Assert.Equal(0, Tekstovi(Sub() Klik(r.btnNovaStavka)))
+            Assert.Equal(0, Unesi(r.txtSifra, "A1"))
+            r.ceIzlaz.EditValue = 0D
+            Assert.Equal(1, Tekstovi(Sub() Klik(r.btnSnimiSta)))
+            For Each s In {({"A1", 4D}), ({"A2", 1D})}
+                Assert.Equal(0, Unesi(r.txtSifra, s(0)))
+                If r.txtSifraOpis.Text = "" Then r.txtSifraOpis.Text = s(0)
+                r.ceIzlaz.EditValue = s(1)
+                Assert.Equal(0, Tekstovi(Sub() Klik(r.btnSnimiSta)))
+            Next
+            Assert.True(SacekajDok(Function() r.GVSta.RowCount = 2 AndAlso Enumerable.Range(0, 2).All(Function(i) CInt(r.GVSta.GetRowCellValue(i, r.colRES_ID)) > 0)))
+            ZatvoriPoruke(Sub() Klik(r.btnOtkaziSta))
+            ZatvoriPoruke(Sub() r.Close())
+        End Using
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim r = Otvori(Of ReversiForm)(f, f.rpPRO, f.btnPROReversi)
+            Ucitana(r)
+            Assert.True(SacekajDok(Function() r.GVZag.RowCount = 1))
+            Assert.True(SacekajDok(Function() r.GVSta.RowCount = 2))
+            Dim a1 = r.GVSta.LocateByValue(0, r.colRES_SIFRA, "A1")
+            Assert.Equal(4D, CDec(r.GVSta.GetRowCellValue(a1, r.colRES_KOLICINA)))
+            ZatvoriPoruke(Sub() r.Close())
+        End Using
+    End Sub
+
+    ' The auxiliary documents and the reversals of the VP and PRO pages are one screen each: each item opens it for
+    ' its page's kind of warehouse, and the reversals on that page's warehouse (VP 1, PRO 3).
+    <Fact>
+    Public Sub PomocniDokumentiAndReversiItemsOpenTheirScreenForTheirPage()
+        Using f As New MainForm
+            Dim h = f.Handle
+            For Each par In {Tuple.Create(CObj(f.rpVP), CObj(f.btnVPPomDok), 1), Tuple.Create(CObj(f.rpPRO), CObj(f.btnPROPomDok), 3)}
+                Dim p = Otvori(Of PomocniDokumentiForm)(f, par.Item1, par.Item2)
+                Ucitana(p)
+                Assert.Equal(CType(par.Item3, VrsteSkladista), p.vrstaSkladista)
+                ZatvoriPoruke(Sub() p.Close())
+                p.Dispose()
+            Next
+            For Each par In {Tuple.Create(CObj(f.rpVP), CObj(f.btnVPReversi), 1), Tuple.Create(CObj(f.rpPRO), CObj(f.btnPROReversi), 3)}
+                Dim r = Otvori(Of ReversiForm)(f, par.Item1, par.Item2)
+                Ucitana(r)
+                Assert.Equal(CType(par.Item3, VrsteSkladista), r._vrstaSkladista)
+                Assert.True(SacekajDok(Function() CInt(GetType(ReversiForm).GetField("_Konto", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(r)) = par.Item3))
+                ZatvoriPoruke(Sub() r.Close())
+                r.Dispose()
+            Next
         End Using
     End Sub
 
