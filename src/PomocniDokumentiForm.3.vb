@@ -378,7 +378,6 @@ Partial Public Class PomocniDokumentiForm
         SnimiZagThread = New Thread(Sub() myDBArgument.SnimiPomDokZaglavlje(mydr))
         SnimiZagThread.Name = "SnimiPomDokZag"
         SnimiZagThread.IsBackground = True
-        SnimiZagThread.Start()
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
         If Me.isNew Then
             ' isLoading is raised only for the duration of the add.
@@ -389,6 +388,8 @@ Partial Public Class PomocniDokumentiForm
             myFazRowIndex = Me.GVZag.LocateByValue(0, colPZ_ID, zagId)
             Me.GVZag.FocusedRowHandle = myFazRowIndex
         End If
+        ' Started once the row is in its table: the save reads the row the add would change under it.
+        SnimiZagThread.Start()
         Return IsValidData
     End Function
 
@@ -500,7 +501,6 @@ Partial Public Class PomocniDokumentiForm
             SnimiStaThread = New Thread(Sub() myDBArgument.SnimiPomDokStavka(mydr))
             SnimiStaThread.Name = "SnimiPomDokSta"
             SnimiStaThread.IsBackground = True
-            SnimiStaThread.Start()
             ' Only new items are added and focused. An edited row is already in dtSta.
             If Me.isNew Then
                 Me.dtSta.Rows.Add(mydr)
@@ -508,6 +508,7 @@ Partial Public Class PomocniDokumentiForm
                 myFasRowIndex = Me.GVSta.LocateByValue(0, colPS_ID, Me.staId)
                 Me.GVSta.FocusedRowHandle = myFasRowIndex
             End If
+            SnimiStaThread.Start()
             Return IsValidData
         End If
     End Function

@@ -122,9 +122,11 @@ Partial Public Class Store
         ' The goods documents' headers and lines (Roba.vb).
         Dim roba = Robno(op, firma, ulaz)
         If roba IsNot Nothing Then Return roba
-        ' The auxiliary documents (PomocniDokumenti.vb).
+        ' The auxiliary documents and the reversals (PomocniDokumenti.vb, Reversi.vb).
         Dim pomocni = PomocniDokument(op, firma, ulaz)
         If pomocni IsNot Nothing Then Return pomocni
+        Dim reversi = Revers(op, firma, ulaz)
+        If reversi IsNot Nothing Then Return reversi
         ' The ledger's lines (CloudGK): SnimiStavku keeps them and PopulateGrid reads the same family.
         If op.Contract = "ICloudGK" AndAlso {"SnimiStavku", "PopulateGrid"}.Contains(op.Name) Then porodica = "GKStavke"
         ' The answers below come from the kept lines; while none are kept, these operations are answered as any other.
