@@ -173,7 +173,6 @@ Partial Public Class RadniNalogForm
             SnimiZagThread.Name = "SnimiRMZag"
             ' A background thread does not keep the process alive after the form closes.
             SnimiZagThread.IsBackground = True
-            SnimiZagThread.Start()
             ' ide callback SnimiZagEnd
         Else
             Ok = False
@@ -217,6 +216,8 @@ Partial Public Class RadniNalogForm
             Next
             dtZag.Rows(GVZag.GetDataSourceRowIndex(myFazRowIndex))("Proizvodi") = sb.ToString
 
+            ' Started once the row is in the grid: SnimiZagEnd finds it there by its old id.
+            SnimiZagThread.Start()
         End If
         zag.Dispose()
 

@@ -133,7 +133,7 @@ Public Class JobsProizvodnjaTests
     ' A work order in production warehouse 3: the header with no product is refused with a warning; two products
     ' (A1 10, A2 5) picked in the product dialog, the header saves and gets its server id; a new screen's reload
     ' lists the order and, edited, its two products.
-    <Fact(Skip:="Intermittent (about half the runs): SnimiZaglavlje does not find the new header row it has just added to the grid (LocateByValue gives no row, dtZag.Rows(MinValue) throws); cause not found in the session, see notes s4_pro.md")>
+    <Fact>
     Public Sub RadniNalogSavesAnOrderWithTwoProductsAndWarnsOfNoProduct()
         Using f As New MainForm
             Dim h = f.Handle
