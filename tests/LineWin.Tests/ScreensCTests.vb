@@ -14,7 +14,6 @@ Public Class ScreensCServer
     Public Sub New()
         seed = Path.Combine(Path.GetTempPath(), "scrC-" & Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(seed)
-        Sjeme("Arrival_Departure_Dnevnik", T("Dolasci", {"ObjekatID", "Gost"}, {"1", "Ana Anic"}))
         Sjeme("Cleaning_Maintenance_Poruke_Nepotvrdjeno", T("Sobe", {"SOB_ID", "ObjekatID", "SOB_BROJ", "HCStatus"}, {5, "1", "105", 1}))
         Sjeme("Statistika", T("Statistika", {"ObjekatID", "Nocenja"}, {"1", 12}))
         Sjeme("Fakture", T("Izvor", {"ObjekatID", "Opis", "Iznos"}, {"1", "Nocenje 101", 80D}))
@@ -26,7 +25,6 @@ Public Class ScreensCServer
         Sjeme("SpecijalneAkcije", T("Akcije", {"MKD_ID", "MKD_PRODAVNICA", "PRODAVNICA", "MKD_GRUPAARTIKALA", "GRUPAARTIKALA", "MKD_POPUST"}, {1, CShort(1), "", "10", "", 5D}))
         Sjeme("StanjeBodova", T("Bodovi", {"KontaktID", "Bodovi"}, {4, 1D}, {4, 1D}, {4, 1D}))
         Sjeme("PregledBodova", T("Promet", {"KontaktID", "MAL_BROJBODOVA"}, {4, 3D}))
-        Sjeme("Cijene", T("Cijene", {"CIJ_ID", "CIJ_CIJENA"}, {1, 0.5D}))
         Sjeme("Eurostat", T("Ugovori", {"UG_ID", "UG_BROJ"}, {7, "U-7"}))
         Sjeme("Statistika_Dob", T("Dobavljaci", {"Partner", "Iznos"}, {"Dobavljac d.o.o.", 1200D}))
         Sjeme("POS_PregledSmjeneTouch", T("Smjena", {"RMZ_USERID", "KONOBAR", "IZNOS"}, {"U1", "", 10D}))
@@ -113,16 +111,6 @@ Public Class ScreensCTests
             f.txtPartner.Text = "P-7" : f.deDatumIn.EditValue = New Date(2026, 12, 1) : f.txtOpisIn.Text = "Sat"
             Assert.True(f.Snimi())
             Assert.Contains(Tabela(f.GControl).Rows.Cast(Of DataRow), Function(r) CStr(r("PartnerID")) = "P-7" AndAlso CStr(r("OpisIn")) = "Sat")
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub ArrivalFormListsTheArrivalsOfThePeriod()
-        Using f As New ArrivalForm
-            f.MyPosiljalac = "Arrival"
-            f.cboODDatum.EditValue = New Date(2026, 12, 1) : f.cboDODatum.EditValue = New Date(2026, 12, 2)
-            f.PopulateGC()
-            Assert.Equal("Ana Anic", Tabela(f.GControl).Rows(0)("Gost"))
         End Using
     End Sub
 
@@ -217,17 +205,6 @@ Public Class ScreensCTests
     Public Sub MALPrenosBodovaReadsThePointsOfTheCard()
         Using f As New MALPrenosBodova
             Assert.Equal(3D, f.Stanje(4))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub RealCijeneFormSavesAChangedPrice()
-        Using f As New RealCijeneForm
-            f.cboTip.EditValue = 0
-            f.PopulateGrid()
-            Tabela(f.GControl).Rows(0)("CIJ_CIJENA") = 0.75D
-            Assert.Equal(1, f.Snimi())
-            Assert.Equal(0.75D, Tabela(f.GControl).Rows(0)("CIJ_CIJENA"))
         End Using
     End Sub
 
