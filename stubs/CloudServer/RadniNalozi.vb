@@ -10,7 +10,8 @@ Partial Public Class Store
     ''' <summary>Keeps the products a work order's save sends and gives the answer's text with the order's parent id.</summary>
     Private Shared Function ProizvodiNaloga(ds As DataSet, zaglavlje As DataRow, xDT As Object) As String
         Dim np = TryCast(xDT, DataTable)
-        If np Is Nothing OrElse np.TableName <> "NP" Then Return ""
+        ' Only a work order (kind 95) sends its products there; an invoice's or receipt's table of that name is its payment methods.
+        If np Is Nothing OrElse np.TableName <> "NP" OrElse Convert.ToString(zaglavlje("RMZ_VD")) <> "95" Then Return ""
         If IsDBNull(zaglavlje("RMZ_OTAC_ID")) OrElse CInt(zaglavlje("RMZ_OTAC_ID")) <= 0 Then zaglavlje("RMZ_OTAC_ID") = zaglavlje("RMZ_ID")
         Dim otac = CInt(zaglavlje("RMZ_OTAC_ID"))
         If Not ds.Tables.Contains("tblRNProizvodi") Then
