@@ -145,6 +145,9 @@ Partial Public Class Store
         ' The goods inquiries, worked out from the goods documents that Roba.vb keeps (Kartice.vb).
         Dim upit = RobniUpiti(op, firma, ulaz)
         If upit IsNot Nothing Then Return upit
+        ' The stock against minimum and maximum, the best-selling articles and the cards as a table (Upiti.vb).
+        Dim upiti = Me.Upiti(op, firma, ulaz)
+        If upiti IsNot Nothing Then Return upiti
         ' The goods documents' headers and lines (Roba.vb).
         Dim roba = Robno(op, firma, ulaz)
         If roba IsNot Nothing Then Return roba

@@ -1,0 +1,115 @@
+' Stand-in cloud server: more goods inquiries worked out from the goods documents kept in Roba.vb (family "Robno",
+' tblRMZag / tblRMSta): the stock against the price list's minimum and maximum (Report_MinMax: each article of the
+' warehouse's price list whose stock up to the day is below its minimum or above its maximum), the best-selling
+' articles (Report_TopArtikli: the invoices' lines of the warehouses in the period per article, by quantity, margin or
+' margin percent) and the cards as a table (Report_KarticeRM_Byte: Report_KarticeRM's lines, of every article when no
+' code is named, as the bytes of a data set) and the services' trade book (Report_TKU: each invoice of the warehouse in
+' the period with its lines' retail value, per article group).
+Partial Public Class Store
+
+    ''' <summary>The answer of one of these inquiries, or Nothing for any other operation.</summary>
+    Private Function Upiti(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        If Not {"Report_MinMax", "Report_TopArtikli", "Report_KarticeRM_Byte", "Report_TKU"}.Contains(op.Name) Then Return Nothing
+        If op.Name = "Report_KarticeRM_Byte" Then
+            ' The cards' lines as Report_KarticeRM gives them (no code named: every article's).
+            Dim plu = Convert.ToString(ulaz("NizSifriPlu")).Trim()
+            If plu = "" Then
+                SyncLock _lock
+                    plu = String.Join(",", Redovi(Kept(firma, "Artikli", False)).Select(Function(a) Convert.ToString(If(a.Table.Columns.Contains("ART_POS_PLUKASE"), a("ART_POS_PLUKASE"), ""))).Where(Function(x) x <> ""))
+                End SyncLock
+            End If
+            Dim kartice As New Operacija With {.Contract = op.Contract, .Name = "Report_KarticeRM"}
+            Dim upit As New Dictionary(Of String, Object)(ulaz)
+            upit("NizSifriPlu") = plu
+            Dim ds = CType(RobniUpiti(kartice, firma, upit)(""), DataSet)
+            Dim ms As New IO.MemoryStream()
+            ds.WriteXml(ms, XmlWriteMode.WriteSchema)
+            Return Odgovor(op, New Dictionary(Of String, Object) From {{op.Name & "Result", ms.ToArray()}, {"isZip", False}, {"sMessage", ""}})
+        End If
+        SyncLock _lock
+            Dim artikli = Redovi(Kept(firma, "Artikli", False))
+            Dim polje = Function(r As DataRow, k As String) If(r IsNot Nothing AndAlso r.Table.Columns.Contains(k), r(k), DBNull.Value)
+            Dim broj = Function(r As DataRow, k As String) If(IsDBNull(polje(r, k)) OrElse Convert.ToString(polje(r, k)) = "", 0D, Convert.ToDecimal(polje(r, k), Globalization.CultureInfo.InvariantCulture))
+            Dim artikal = Function(sifra As Object) artikli.FirstOrDefault(Function(a) Convert.ToString(a("ART_SIFRA")) = Convert.ToString(sifra))
+            Dim robno = Kept(firma, "Robno", False)
+            Dim zaglavlja = If(robno IsNot Nothing AndAlso robno.Tables.Contains("tblRMZag"), robno.Tables("tblRMZag").Rows.Cast(Of DataRow)().ToDictionary(Function(z) Convert.ToString(z("RMZ_ID"))), New Dictionary(Of String, DataRow))
+            Dim stavke = If(robno IsNot Nothing AndAlso robno.Tables.Contains("tblRMSta"), robno.Tables("tblRMSta").Rows.Cast(Of DataRow)().Where(Function(s) zaglavlja.ContainsKey(Convert.ToString(s("RMZ_ID")))).ToList(), New List(Of DataRow))
+            Dim zag = Function(s As DataRow) zaglavlja(Convert.ToString(s("RMZ_ID")))
+            Dim datum = Function(s As DataRow) If(IsDBNull(polje(zag(s), "RMZ_DATDOK")), Date.MinValue, CDate(zag(s)("RMZ_DATDOK")).Date)
+            ' The kind of a line's document (its tens: 2 invoices, 3 pro-formas, which move no stock).
+            Dim vrsta = Function(s As DataRow) If(IsDBNull(polje(zag(s), "RMZ_VD")), 0, CInt(zag(s)("RMZ_VD")) \ 10)
+            Dim skladiste = Function(s As DataRow) Convert.ToString(zag(s)("RMZ_SKLADISTE"))
+            Dim izvjestaj As New DataSet("RMIzvjestaji1")
+            Dim t As DataTable
+            If op.Name = "Report_MinMax" Then
+                ' The warehouse's price list gives each article's minimum (SKC_MINKOL) and maximum (SKC_MAXKOL; 0: none).
+                Dim sklad = Convert.ToString(ulaz("Skladiste")), naDan = CDate(ulaz("Datum")).Date
+                t = izvjestaj.Tables.Add("RobnoTablica")
+                For Each k In {"RMS_SIFRA", "ART_KATBR", "ART_NAZIV"}
+                    t.Columns.Add(k)
+                Next
+                For Each k In {"RMS_ULAZ", "RMS_IZLAZ", "RMS_FC"}
+                    t.Columns.Add(k, GetType(Decimal))
+                Next
+                For Each c In Redovi(Kept(firma, "SkladCijene_Stream", False)).Where(Function(x) Convert.ToString(x("SKC_SKLADISTE")) = sklad).OrderBy(Function(x) Convert.ToString(x("SKC_SIFRA")))
+                    Dim sifra = Convert.ToString(c("SKC_SIFRA"))
+                    Dim min = broj(c, "SKC_MINKOL"), max = broj(c, "SKC_MAXKOL")
+                    If min = 0 AndAlso max = 0 Then Continue For
+                    Dim stanje = stavke.Where(Function(s) Convert.ToString(s("RMS_SIFRA")) = sifra AndAlso skladiste(s) = sklad AndAlso datum(s) <= naDan AndAlso vrsta(s) <> 3).Sum(Function(s) broj(s, "RMS_ULAZ") - broj(s, "RMS_IZLAZ"))
+                    If stanje >= min AndAlso (max = 0 OrElse stanje <= max) Then Continue For
+                    Dim a = artikal(sifra)
+                    t.Rows.Add(sifra, polje(a, "ART_KATBR"), polje(a, "ART_NAZIV"), min, max, stanje)
+                Next
+                Return New Dictionary(Of String, Object) From {{"", izvjestaj}, {"sMessage", ""}}
+            End If
+            If op.Name = "Report_TKU" Then
+                ' Each invoice (kinds 2x) of the warehouse in the period, by date, with its lines' retail value per article group.
+                Dim sklad = Convert.ToString(ulaz("Sklad")), odDana = CDate(ulaz("OdDat")).Date, doDana = CDate(ulaz("DoDat")).Date
+                Dim grupe = Redovi(Kept(firma, "GrupeArtikala", False))
+                Dim partneri = Redovi(Kept(firma, "Partneri", False))
+                t = izvjestaj.Tables.Add("RobnoTablica")
+                t.Columns.Add("RBR", GetType(Integer)) : t.Columns.Add("RMZ_DATDOK", GetType(Date))
+                For Each k In {"VDNaziv", "AGP_KATEGORIJA", "AGP_NAZIV"}
+                    t.Columns.Add(k)
+                Next
+                t.Columns.Add("RMS_IZLAZMPV", GetType(Decimal))
+                For Each g In stavke.Where(Function(s) vrsta(s) = 2 AndAlso skladiste(s) = sklad AndAlso datum(s) >= odDana AndAlso datum(s) <= doDana).
+                        GroupBy(Function(s) Tuple.Create(CInt(s("RMZ_ID")), Convert.ToString(polje(artikal(s("RMS_SIFRA")), "ART_GRUPA")))).OrderBy(Function(x) datum(x.First())).ThenBy(Function(x) x.Key.Item1)
+                    Dim z = zag(g.First())
+                    Dim grupa = grupe.FirstOrDefault(Function(x) Convert.ToString(x("AGP_ID")) = g.Key.Item2)
+                    Dim partner = partneri.FirstOrDefault(Function(x) Convert.ToString(x("P_SIFRA")) = Convert.ToString(polje(z, "RMZ_PARTNER")))
+                    t.Rows.Add(t.Rows.Count + 1, z("RMZ_DATDOK"), Convert.ToString(polje(z, "RMZ_DOK")) & " " & Convert.ToString(If(IsDBNull(polje(partner, "P_NAZIV")), polje(z, "RMZ_PARTNER"), partner("P_NAZIV"))),
+                               g.Key.Item2, polje(grupa, "AGP_NAZIV"), g.Sum(Function(s) broj(s, "RMS_IZLAZMPV")))
+                Next
+                Return New Dictionary(Of String, Object) From {{"", izvjestaj}, {"sMessage", ""}}
+            End If
+            ' Report_TopArtikli: the invoices' lines of the warehouses in the period, per article; Vrsta orders them by
+            ' quantity (0), margin (1, selling less purchase value) or margin percent (2).
+            Dim niz = Convert.ToString(ulaz("nizSkladista")).Split(","c).Select(Function(x) x.Trim()).ToList()
+            Dim od = CDate(ulaz("OdDat")).Date, doDat = CDate(ulaz("DoDat")).Date
+            Dim poretak = CInt(ulaz("Vrsta"))
+            izvjestaj.DataSetName = "RMIzvjestaji"
+            t = izvjestaj.Tables.Add("DT_TopArtikli")
+            t.Columns.Add("RBR", GetType(Integer))
+            For Each k In {"SIFRA", "NAZIV", "JM"}
+                t.Columns.Add(k)
+            Next
+            For Each k In {"KOL", "MARZA", "VPV", "MPV"}
+                t.Columns.Add(k, GetType(Decimal))
+            Next
+            Dim prodaja = stavke.Where(Function(s) vrsta(s) = 2 AndAlso niz.Contains(skladiste(s)) AndAlso datum(s) >= od AndAlso datum(s) <= doDat).GroupBy(Function(s) Convert.ToString(s("RMS_SIFRA"))).
+                Select(Function(g) New With {.Sifra = g.Key, .Kol = g.Sum(Function(s) broj(s, "RMS_IZLAZ")), .Nv = g.Sum(Function(s) broj(s, "RMS_IZLAZNV")), .Vpv = g.Sum(Function(s) broj(s, "RMS_IZLAZVPV")), .Mpv = g.Sum(Function(s) broj(s, "RMS_IZLAZMPV"))}).ToList()
+            Dim kljuc = Function(x As Object) As Decimal
+                            If poretak = 0 Then Return x.Kol
+                            If poretak = 1 Then Return x.Vpv - x.Nv
+                            Return If(x.Nv = 0, 0D, (x.Vpv - x.Nv) / x.Nv)
+                        End Function
+            For Each x In prodaja.OrderByDescending(Function(p) kljuc(p)).ThenBy(Function(p) p.Sifra)
+                Dim a = artikal(x.Sifra)
+                t.Rows.Add(t.Rows.Count + 1, x.Sifra, polje(a, "ART_NAZIV"), polje(a, "ART_JM"), x.Kol, x.Vpv - x.Nv, x.Vpv, x.Mpv)
+            Next
+            Return New Dictionary(Of String, Object) From {{"", izvjestaj}, {"sOdgovor", ""}}
+        End SyncLock
+    End Function
+
+End Class
