@@ -600,6 +600,8 @@ Public Class classPartneri
         Dim prod_table As New DataTable("Proizvodjaci")
         Dim query = From p In cachePartneri.AsEnumerable Where sifre.Contains(NullToPrazno(p!P_SIFRA)) Order By NullToPrazno(p!P_NAZIV) Select P_SIFRA = p!P_SIFRA, P_NAZIV = p!P_NAZIV, PUNINAZIV = p!P_SIFRA & " - " & NullToPrazno(p!P_NAZIV)
         If query IsNot Nothing Then prod_table = modPomocneFunkcije.query_to_DataTable(query)
+        ' No producer or importer named: the lookup still has its columns (the screens add an empty first row).
+        If prod_table.Columns.Count = 0 Then prod_table.Columns.Add("P_SIFRA") : prod_table.Columns.Add("P_NAZIV") : prod_table.Columns.Add("PUNINAZIV")
         Return prod_table
     End Function
     ''' <summary>Partners named as producer of an article (ART_PROIZVID), P_SIFRA/P_NAZIV.</summary>

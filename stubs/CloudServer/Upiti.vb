@@ -4,12 +4,14 @@
 ' articles (Report_TopArtikli: the invoices' lines of the warehouses in the period per article, by quantity, margin or
 ' margin percent) and the cards as a table (Report_KarticeRM_Byte: Report_KarticeRM's lines, of every article when no
 ' code is named, as the bytes of a data set) and the services' trade book (Report_TKU: each invoice of the warehouse in
-' the period with its lines' retail value, per article group).
+' the period with its lines' retail value, per article group) and the goods' value cards (RM_KarticeRobe_Report_PS,
+' ..._Sint_PS: each line of the warehouses' articles of the chosen groups in the period, with its value in and out at
+' the warehouses' price: selling for wholesale, retail for retail, purchase for production).
 Partial Public Class Store
 
     ''' <summary>The answer of one of these inquiries, or Nothing for any other operation.</summary>
     Private Function Upiti(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
-        If Not {"Report_MinMax", "Report_TopArtikli", "Report_KarticeRM_Byte", "Report_TKU"}.Contains(op.Name) Then Return Nothing
+        If Not {"Report_MinMax", "Report_TopArtikli", "Report_KarticeRM_Byte", "Report_TKU", "RM_KarticeRobe_Report_PS", "RM_KarticeRobe_Report_Sint_PS"}.Contains(op.Name) Then Return Nothing
         If op.Name = "Report_KarticeRM_Byte" Then
             ' The cards' lines as Report_KarticeRM gives them (no code named: every article's).
             Dim plu = Convert.ToString(ulaz("NizSifriPlu")).Trim()
@@ -82,6 +84,40 @@ Partial Public Class Store
                                g.Key.Item2, polje(grupa, "AGP_NAZIV"), g.Sum(Function(s) broj(s, "RMS_IZLAZMPV")))
                 Next
                 Return New Dictionary(Of String, Object) From {{"", izvjestaj}, {"sMessage", ""}}
+            End If
+            If op.Name.StartsWith("RM_KarticeRobe") Then
+                Dim sklad = Convert.ToString(ulaz("nizSkladista")).Split(","c).Select(Function(x) x.Trim()).ToList()
+                Dim grupeNiz = Convert.ToString(ulaz("nizGrupa")).Split(","c).Select(Function(x) x.Trim()).ToList()
+                Dim odDana = CDate(ulaz("OdDat")).Date, doDana = CDate(ulaz("DoDat")).Date
+                Dim predracuni = ulaz.ContainsKey("predracuniOT") AndAlso CBool(ulaz("predracuniOT"))
+                Dim cijena = If(CInt(ulaz("VS")) = 2, "MPV", If(CInt(ulaz("VS")) = 3, "NV", "VPV"))
+                Dim grupe = Redovi(Kept(firma, "GrupeArtikala", False))
+                t = izvjestaj.Tables.Add("KarticeRobe")
+                For Each k In {"AGP_KATEGORIJA", "AGP_NAZIV", "RMS_SIFRA", "ART_NAZIV", "RMZ_DOK", "VDNaziv", "NALOG"}
+                    t.Columns.Add(k)
+                Next
+                t.Columns.Add("RMZ_DATDOK", GetType(Date))
+                For Each k In {"NC", "RMS_ULAZ", "RMS_IZLAZ", "RMS_ULAZMARZAV", "RMS_IZLAZMARZAV", "RMS_ULAZPOREZV", "RMS_IZLAZPOREZV", "Duguje", "Potrazuje", "Saldo", "Stanje", "NV_SALDO"}
+                    t.Columns.Add(k, GetType(Decimal))
+                Next
+                For Each s In stavke.Where(Function(x) sklad.Contains(skladiste(x)) AndAlso grupeNiz.Contains(Convert.ToString(polje(artikal(x("RMS_SIFRA")), "ART_GRUPA"))) AndAlso
+                                                   datum(x) >= odDana AndAlso datum(x) <= doDana AndAlso (predracuni OrElse vrsta(x) <> 3)).OrderBy(Function(x) Convert.ToString(x("RMS_SIFRA"))).ThenBy(Function(x) datum(x)).ThenBy(Function(x) CInt(x("RMS_ID")))
+                    Dim z = zag(s), a = artikal(s("RMS_SIFRA"))
+                    Dim grupa = grupe.FirstOrDefault(Function(x) Convert.ToString(x("AGP_ID")) = Convert.ToString(polje(a, "ART_GRUPA")))
+                    Dim r = t.NewRow()
+                    r("AGP_KATEGORIJA") = polje(grupa, "AGP_KATEGORIJA") : r("AGP_NAZIV") = polje(grupa, "AGP_NAZIV") : r("RMS_SIFRA") = s("RMS_SIFRA") : r("ART_NAZIV") = polje(a, "ART_NAZIV")
+                    r("RMZ_DOK") = polje(z, "RMZ_DOK") : r("VDNaziv") = polje(z, "RMZ_VD") : r("RMZ_DATDOK") = polje(z, "RMZ_DATDOK")
+                    r("NALOG") = If(IsDBNull(polje(z, "RMZ_VN")), DBNull.Value, CObj(Convert.ToString(z("RMZ_VN")) & "-" & Convert.ToString(polje(z, "RMZ_NALOG"))))
+                    For Each k In {"NC", "ULAZ", "IZLAZ", "ULAZMARZAV", "IZLAZMARZAV", "ULAZPOREZV", "IZLAZPOREZV"}
+                        r(If(k = "NC", k, "RMS_" & k)) = broj(s, "RMS_" & k)
+                    Next
+                    r("Duguje") = broj(s, "RMS_ULAZ" & cijena) : r("Potrazuje") = broj(s, "RMS_IZLAZ" & cijena)
+                    r("Saldo") = CDec(r("Duguje")) - CDec(r("Potrazuje")) : r("Stanje") = broj(s, "RMS_ULAZ") - broj(s, "RMS_IZLAZ") : r("NV_SALDO") = broj(s, "RMS_ULAZNV") - broj(s, "RMS_IZLAZNV")
+                    t.Rows.Add(r)
+                Next
+                Dim ms As New IO.MemoryStream()
+                izvjestaj.WriteXml(ms, XmlWriteMode.WriteSchema)
+                Return Odgovor(op, New Dictionary(Of String, Object) From {{"Bajtovi", ms.ToArray()}, {op.Name & "Result", ms.ToArray()}, {"IsZip", False}, {"sMessage", ""}})
             End If
             ' Report_TopArtikli: the invoices' lines of the warehouses in the period, per article; Vrsta orders them by
             ' quantity (0), margin (1, selling less purchase value) or margin percent (2).

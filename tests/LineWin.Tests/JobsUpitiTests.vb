@@ -321,6 +321,39 @@ Public Class JobsUpitiTests
         End Using
     End Sub
 
+    ' The goods' value cards (btnVPKarticeRobe; MP and PRO differ by the warehouses' kind): with no article group ticked
+    ' it warns; at the detailed level, for this month, A1's lines are the receipt (10 in, 17.10 at selling price) and the
+    ' invoice (4 out, 8.00), A2's the receipt (20) and the invoice (10); the summary level prints from the same lines.
+    <Fact>
+    Public Sub GoodsCardsShowEachArticlesLinesWithTheirValues()
+        Dokumenti()
+        Using f As New MainForm
+            Dim h = f.Handle
+            For Each par In {Tuple.Create(CObj(f.rpVP), CObj(f.btnVPKarticeRobe), "1,4"), Tuple.Create(CObj(f.rpMP), CObj(f.btnMPKarticeRobe), "2"), Tuple.Create(CObj(f.rpPRO), CObj(f.btnPROKarticeRobe), "3")}
+                Dim k = Otvori(Of RMKarticeRobeUpitna)(f, par.Item1, par.Item2)
+                Ucitana(k)
+                Assert.Equal(par.Item3, String.Join(",", Enumerable.Range(0, k.GView.RowCount).Select(Function(i) Convert.ToString(k.GView.GetRowCellValue(i, "SKL_ID")))))
+                If par.Item3 = "1,4" Then
+                    Dim grupe = CType(GetType(RMKarticeRobeUpitna).GetField("selektGrupa", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(k), GridCheckMarkSelection)
+                    grupe.ClearSelection()
+                    Assert.Equal(1, ZatvoriPoruke(Sub() Klik(k.btnPrintaj)))
+                    grupe.SelectRow(0, True)
+                    k.rgNivoIzvjestaja.EditValue = CByte(3)
+                    Dim redovi = Ispisano(k.btnPrintaj)
+                    ' Each line: kind, document ..., quantity in, quantity out ...; A1's receipt and invoice, then A2's.
+                    Dim stavke = redovi.Where(Function(r) r.Length > 8 AndAlso {"61", "21"}.Any(Function(v) r.Contains(v))).ToList()
+                    Assert.Equal(4, stavke.Count)
+                    Assert.Contains(Kol(10), stavke(0)) : Assert.Contains(Kol(4), stavke(1)) : Assert.Contains(Kol(20), stavke(2)) : Assert.Contains(Kol(10), stavke(3))
+                    Assert.Contains(FormatNumber(8, 2), stavke(1))
+                    k.rgNivoIzvjestaja.EditValue = CByte(0)
+                    Assert.NotEmpty(Ispisano(k.btnPrintaj))
+                End If
+                ZatvoriPoruke(Sub() k.Close())
+                k.Dispose()
+            Next
+        End Using
+    End Sub
+
     ' The FU page's inquiries over a service invoice (F-1 to K1: U1 2 x 50, U2 3 x 30): the invoices' turnover
     ' (btnFUPrometFaktura) lists F-1 with its selling value 190; the services' cards (btnFUKarticeUsluga) show its two
     ' lines out; the services' turnover (btnFUPrometUsluga) U1 2 and U2 3; the services' trade book (btnFUTKU2) the
