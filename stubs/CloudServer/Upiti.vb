@@ -6,12 +6,18 @@
 ' code is named, as the bytes of a data set) and the services' trade book (Report_TKU: each invoice of the warehouse in
 ' the period with its lines' retail value, per article group) and the goods' value cards (RM_KarticeRobe_Report_PS,
 ' ..._Sint_PS: each line of the warehouses' articles of the chosen groups in the period, with its value in and out at
-' the warehouses' price: selling for wholesale, retail for retail, purchase for production).
+' the warehouses' price: selling for wholesale, retail for retail, purchase for production); the partners of a kind
+' (RM_Lista_Partnera: those on documents whose partner account is of that account type, 152 buyers, 153 suppliers)
+' and the sales by buyer / purchases by supplier (Report_ProdajaPoKupcima: the invoices' or calculations' lines of the
+' chosen warehouses, partners (by till PLU) and groups in the period, summed by the grouping fields and article); the
+' inventories of a warehouse kind (PopulateGridInventuraStanje: headers of kinds 8x) and the stock from them
+' (ReportInventuraStanje: each article's counted quantity in the chosen inventories, plus what came in and less what
+' went out of the first one's warehouse after its day, up to the day asked).
 Partial Public Class Store
 
     ''' <summary>The answer of one of these inquiries, or Nothing for any other operation.</summary>
     Private Function Upiti(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
-        If Not {"Report_MinMax", "Report_TopArtikli", "Report_KarticeRM_Byte", "Report_TKU", "RM_KarticeRobe_Report_PS", "RM_KarticeRobe_Report_Sint_PS"}.Contains(op.Name) Then Return Nothing
+        If Not {"Report_MinMax", "Report_TopArtikli", "Report_KarticeRM_Byte", "Report_TKU", "RM_KarticeRobe_Report_PS", "RM_KarticeRobe_Report_Sint_PS", "RM_Lista_Partnera", "Report_ProdajaPoKupcima", "PopulateGridInventuraStanje", "ReportInventuraStanje"}.Contains(op.Name) Then Return Nothing
         If op.Name = "Report_KarticeRM_Byte" Then
             ' The cards' lines as Report_KarticeRM gives them (no code named: every article's).
             Dim plu = Convert.ToString(ulaz("NizSifriPlu")).Trim()
@@ -118,6 +124,86 @@ Partial Public Class Store
                 Dim ms As New IO.MemoryStream()
                 izvjestaj.WriteXml(ms, XmlWriteMode.WriteSchema)
                 Return Odgovor(op, New Dictionary(Of String, Object) From {{"Bajtovi", ms.ToArray()}, {op.Name & "Result", ms.ToArray()}, {"IsZip", False}, {"sMessage", ""}})
+            End If
+            If op.Name = "RM_Lista_Partnera" Then
+                Dim konta = Redovi(Kept(firma, "Konta", False)).Where(Function(x) Convert.ToString(polje(x, "K_TIPKONTA")) = Convert.ToString(ulaz("xNiz"))).Select(Function(x) Convert.ToString(x("K_KONTO"))).ToList()
+                Dim sifre = zaglavlja.Values.Where(Function(z) konta.Contains(Convert.ToString(polje(z, "RMZ_KONTOPAR")))).Select(Function(z) Convert.ToString(z("RMZ_PARTNER"))).Distinct().ToList()
+                t = New DataTable("Partneri")
+                For Each k In {"P_SIFRA", "P_NAZIV", "P_TipPartnera", "P_PLUKASE"}
+                    t.Columns.Add(k)
+                Next
+                For Each pr In Redovi(Kept(firma, "Partneri", False)).Where(Function(x) sifre.Contains(Convert.ToString(x("P_SIFRA")))).OrderBy(Function(x) Convert.ToString(x("P_SIFRA")))
+                    t.Rows.Add(pr("P_SIFRA"), polje(pr, "P_NAZIV"), polje(pr, "P_TIP"), polje(pr, "P_PLUKASE"))
+                Next
+                Return Odgovor(op, New Dictionary(Of String, Object) From {{"XDT", t}, {"sOdgovor", ""}})
+            End If
+            If op.Name = "Report_ProdajaPoKupcima" Then
+                ' KontrolnoPolje 0: the suppliers' calculations (in, purchase value); 1 to 3: the buyers' invoices (out) at the
+                ' purchase, selling or retail price.
+                Dim izvor = CType(ulaz("DS"), DataSet)
+                Dim izbor = Function(tabela As String) If(izvor.Tables.Contains(tabela), izvor.Tables(tabela).Rows.Cast(Of DataRow)().Select(Function(x) Convert.ToString(x(0))).ToList(), Nothing)
+                Dim sklad = izbor("tblSklad"), plu = izbor("tblPartneri"), grupeNiz = izbor("tblArtGrupe")
+                Dim partneri = Redovi(Kept(firma, "Partneri", False))
+                Dim sifre = partneri.Where(Function(x) plu.Contains(Convert.ToString(polje(x, "P_PLUKASE")))).Select(Function(x) Convert.ToString(x("P_SIFRA"))).ToList()
+                Dim odDana = CDate(ulaz("odDatuma")).Date, doDana = CDate(ulaz("doDatuma")).Date
+                Dim cijena = CInt(ulaz("KontrolnoPolje"))
+                Dim strana = If(cijena = 0, "RMS_ULAZ", "RMS_IZLAZ")
+                Dim iznos = strana & {"NV", "NV", "VPV", "MPV"}(Math.Max(0, Math.Min(cijena, 3)))
+                Dim polja = Convert.ToString(ulaz("GroupPolja")).Split("|"c).Where(Function(x) x <> "").Select(Function(x) x.Substring(x.LastIndexOf("."c) + 1)).ToList()
+                Dim grupe = Redovi(Kept(firma, "GrupeArtikala", False))
+                Dim vrijednostPolja = Function(s As DataRow, k As String) As String
+                                          If k.StartsWith("RMZ_") Then Return Convert.ToString(polje(zag(s), k))
+                                          If k.StartsWith("AGP_") Then Return Convert.ToString(polje(grupe.FirstOrDefault(Function(x) Convert.ToString(x("AGP_ID")) = Convert.ToString(polje(artikal(s("RMS_SIFRA")), "ART_GRUPA"))), k))
+                                          Return Convert.ToString(polje(artikal(s("RMS_SIFRA")), k))
+                                      End Function
+                t = izvjestaj.Tables.Add("ProdajaPoKupcima")
+                For Each k In polja
+                    t.Columns.Add(k)
+                    If k = "RMZ_PARTNER" Then t.Columns.Add("P_NAZIV")
+                Next
+                t.Columns.Add("RMS_SIFRA") : t.Columns.Add("ART_NAZIV") : t.Columns.Add("KOL", GetType(Decimal)) : t.Columns.Add("IZNOS", GetType(Decimal))
+                Dim linije = stavke.Where(Function(x) vrsta(x) = If(cijena = 0, 6, 2) AndAlso sklad.Contains(skladiste(x)) AndAlso sifre.Contains(Convert.ToString(polje(zag(x), "RMZ_PARTNER"))) AndAlso
+                                              (grupeNiz Is Nothing OrElse grupeNiz.Contains(Convert.ToString(polje(artikal(x("RMS_SIFRA")), "ART_GRUPA")))) AndAlso datum(x) >= odDana AndAlso datum(x) <= doDana)
+                For Each g In linije.GroupBy(Function(x) String.Join("|", polja.Select(Function(k) vrijednostPolja(x, k))) & "|" & Convert.ToString(x("RMS_SIFRA"))).OrderBy(Function(x) x.Key)
+                    Dim r = t.NewRow()
+                    For Each k In polja
+                        r(k) = vrijednostPolja(g.First(), k)
+                        If k = "RMZ_PARTNER" Then r("P_NAZIV") = polje(partneri.FirstOrDefault(Function(x) Convert.ToString(x("P_SIFRA")) = CStr(r(k))), "P_NAZIV")
+                    Next
+                    r("RMS_SIFRA") = g.First()("RMS_SIFRA") : r("ART_NAZIV") = polje(artikal(g.First()("RMS_SIFRA")), "ART_NAZIV")
+                    r("KOL") = g.Sum(Function(x) broj(x, strana)) : r("IZNOS") = g.Sum(Function(x) broj(x, iznos))
+                    t.Rows.Add(r)
+                Next
+                Dim ms As New IO.MemoryStream()
+                izvjestaj.WriteXml(ms, XmlWriteMode.WriteSchema)
+                Return Odgovor(op, New Dictionary(Of String, Object) From {{"data", ms.ToArray()}, {"isZip", False}, {"sMessage", ""}})
+            End If
+            If op.Name = "PopulateGridInventuraStanje" Then
+                Dim skladista = Redovi(Kept(firma, "Sklad", False))
+                t = izvjestaj.Tables.Add("Inventure")
+                t.Columns.Add("RMZ_ID", GetType(Integer)) : t.Columns.Add("RMZ_DOK") : t.Columns.Add("RMZ_DATDOK", GetType(Date)) : t.Columns.Add("RMZ_SKLADISTE", GetType(Integer)) : t.Columns.Add("SKL_NAZIV")
+                For Each z In zaglavlja.Values.Where(Function(x) Not IsDBNull(polje(x, "RMZ_VD")) AndAlso CInt(x("RMZ_VD")) \ 10 = 8 AndAlso VrstaSkladista(firma, CInt(x("RMZ_SKLADISTE"))) = CInt(ulaz("VS"))).OrderBy(Function(x) CInt(x("RMZ_ID")))
+                    t.Rows.Add(z("RMZ_ID"), polje(z, "RMZ_DOK"), polje(z, "RMZ_DATDOK"), z("RMZ_SKLADISTE"), polje(skladista.FirstOrDefault(Function(x) Convert.ToString(x("SKL_ID")) = Convert.ToString(z("RMZ_SKLADISTE"))), "SKL_NAZIV"))
+                Next
+                Return New Dictionary(Of String, Object) From {{"", izvjestaj}}
+            End If
+            If op.Name = "ReportInventuraStanje" Then
+                Dim inventure = Convert.ToString(ulaz("NizZags")).Split(","c).Select(Function(x) x.Trim()).ToList()
+                Dim sklad = Convert.ToString(ulaz("PrvoSkladisteID")), prvi = CDate(ulaz("PrviDatum")).Date, naDan = CDate(ulaz("StanjeNaDan")).Date
+                Dim popis = stavke.Where(Function(x) inventure.Contains(Convert.ToString(x("RMZ_ID")))).ToList()
+                Dim promet = stavke.Where(Function(x) skladiste(x) = sklad AndAlso vrsta(x) <> 8 AndAlso vrsta(x) <> 3 AndAlso datum(x) > prvi AndAlso datum(x) <= naDan).ToList()
+                t = izvjestaj.Tables.Add("InventuraStanje")
+                t.Columns.Add("RMS_SIFRA") : t.Columns.Add("ART_NAZIV")
+                For Each k In {"INVENTURA", "ULAZ", "IZLAZ", "STANJE"}
+                    t.Columns.Add(k, GetType(Decimal))
+                Next
+                For Each sifra In popis.Select(Function(x) Convert.ToString(x("RMS_SIFRA"))).Distinct().OrderBy(Function(x) x)
+                    Dim popisano = popis.Where(Function(x) Convert.ToString(x("RMS_SIFRA")) = sifra).Sum(Function(x) broj(x, "RMS_GARANCIJA"))
+                    Dim ulazi = promet.Where(Function(x) Convert.ToString(x("RMS_SIFRA")) = sifra).Sum(Function(x) broj(x, "RMS_ULAZ"))
+                    Dim izlazi = promet.Where(Function(x) Convert.ToString(x("RMS_SIFRA")) = sifra).Sum(Function(x) broj(x, "RMS_IZLAZ"))
+                    t.Rows.Add(sifra, polje(artikal(sifra), "ART_NAZIV"), popisano, ulazi, izlazi, popisano + ulazi - izlazi)
+                Next
+                Return New Dictionary(Of String, Object) From {{"", izvjestaj}, {"sMessage", ""}}
             End If
             ' Report_TopArtikli: the invoices' lines of the warehouses in the period, per article; Vrsta orders them by
             ' quantity (0), margin (1, selling less purchase value) or margin percent (2).

@@ -52,7 +52,7 @@ Public Class JobsUpitiTests
              {New Object() {1, "Veleprodaja centar", 1, 1, "1"}, New Object() {2, "Prodavnica 1", 2, 1, "1"}, New Object() {3, "Pogon proizvodnje", 3, 1, "1"}, New Object() {4, "Veleprodaja 2", 1, 1, "1"}})
         pisi("SkladUserRights", "tblSkladUserRights", {"SUR_ID", "SUR_USERID", "SUR_SKLADISTE", "SUR_VRSTAPRAVA"},
              Enumerable.Range(1, 4).Select(Function(i) New Object() {i, GetUser.UserID, i, 4}).ToArray())
-        pisi("Partneri", "tblPartneri", {"P_SIFRA", "P_NAZIV", "P_TIP", "P_Aktivno"}, {New Object() {"D1", "Dobavljac d.o.o.", "2", 1}, New Object() {"K1", "Kupac d.o.o.", "254", 1}})
+        pisi("Partneri", "tblPartneri", {"P_SIFRA", "P_NAZIV", "P_TIP", "P_Aktivno", "P_PLUKASE"}, {New Object() {"D1", "Dobavljac d.o.o.", "2", 1, 11}, New Object() {"K1", "Kupac d.o.o.", "254", 1, 12}})
         pisi("Konta", "tblKonta", {"K_KONTO", "K_OPISKONTA", "K_TIPKONTA", "K_Aktivno"},
              {New Object() {"4320", "Dobavljaci u zemlji", "153", 1}, New Object() {"2700", "Ulazni PDV", "0", 1}, New Object() {"2110", "Kupci u zemlji", "152", 1}, New Object() {"6110", "Prihodi od usluga", Nothing, 1}})
         pisi("Tarife", "tblTarife", {"TAR_BROJ", "TAR_NAZIV", "TAR_POSTO"}, {New Object() {"E", "PDV 17%", "17"}})
@@ -351,6 +351,88 @@ Public Class JobsUpitiTests
                 ZatvoriPoruke(Sub() k.Close())
                 k.Dispose()
             Next
+        End Using
+    End Sub
+
+    ' The sales by buyer (btnVPProdajaPoKupcima) and the purchases by supplier (btnVPUlaziPoDobavljacima): one screen,
+    ' the item gives the partners' kind. The buyers' list has K1 (the invoice's), the suppliers' D1 (the calculation's);
+    ' with no partner ticked it warns; the sales list A1 4 and A2 10 to K1 at the selling price (8.00, 10.00), the
+    ' purchases A1 10 and A2 20 from D1 at their purchase value (12.00 each).
+    <Fact>
+    Public Sub SalesByBuyerAndPurchasesBySupplierSumTheirDocumentsLines()
+        Dokumenti()
+        Using f As New MainForm
+            Dim h = f.Handle
+            For Each par In {Tuple.Create(CObj(f.btnVPProdajaPoKupcima), "K1", {"K1|A1|" & FormatNumber(4, 2) & "|" & FormatNumber(8, 2), "K1|A2|" & FormatNumber(10, 2) & "|" & FormatNumber(10, 2)}),
+                             Tuple.Create(CObj(f.btnVPUlaziPoDobavljacima), "D1", {"D1|A1|" & FormatNumber(10, 2) & "|" & FormatNumber(12, 2), "D1|A2|" & FormatNumber(20, 2) & "|" & FormatNumber(12, 2)})}
+                Dim p = Otvori(Of RMProdajaNabavkaUpitnaForm)(f, f.rpVP, par.Item1)
+                Ucitana(p)
+                Assert.Equal(par.Item2, String.Join(",", Enumerable.Range(0, p.GViewPartneri.RowCount).Select(Function(i) Convert.ToString(p.GViewPartneri.GetRowCellValue(i, "P_SIFRA")))))
+                Dim partneri = CType(GetType(RMProdajaNabavkaUpitnaForm).GetField("selektKupDob", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(p), GridCheckMarkSelection)
+                partneri.ClearSelection()
+                Assert.Equal(1, ZatvoriPoruke(Sub() Klik(p.btnPrintaj)))
+                partneri.SelectRow(0, True)
+                p.rgSintAnalitika.SelectedIndex = 1
+                If par.Item2 = "K1" Then p.rgCijene.SelectedIndex = 1
+                Dim redovi = Ispisano(p.btnPrintaj)
+                ' Each row: the grouping fields (partner, its name, warehouse, group), the article, its name, quantity, value.
+                Assert.Equal(par.Item3, redovi.Where(Function(r) r.Length > 4 AndAlso r(0) = par.Item2).Select(Function(r) String.Join("|", r(0), r(r.Length - 4), r(r.Length - 2), r(r.Length - 1))).ToArray())
+                ZatvoriPoruke(Sub() p.Close())
+                p.Dispose()
+            Next
+        End Using
+    End Sub
+
+    ' The dialog that has the server make an inventory header: its kind (0: header only), then Kreiraj.
+    Private Shared Function NoviNaServeru(ByVal otvori As Action) As Boolean
+        Dim napravljen = False
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim d = Application.OpenForms.OfType(Of NivelacijaServisiForm)().FirstOrDefault()
+                                   If d Is Nothing OrElse napravljen Then Exit Sub
+                                   napravljen = True
+                                   d.cboVrsta.SelectedIndex = 0
+                                   Klik(d.btnKreiraj)
+                               End Sub
+            t.Start()
+            otvori()
+            t.Stop()
+        End Using
+        Return napravljen
+    End Function
+
+    ' The stock from the inventories (btnPROInventuraStanje): an inventory of production warehouse 3 made through its
+    ' screen (A1 counted 5, A2 7) is listed; with none ticked it warns; for it, today, A1's stock is 5 and A2's 7
+    ' (nothing moved in that warehouse after it).
+    <Fact>
+    Public Sub InventoryStockStartsFromTheCountedQuantities()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim n = Otvori(Of InventuraForm)(f, f.rpPRO, f.btnPROInventura)
+            Ucitana(n)
+            Assert.True(SacekajDok(Function() n.GCZag.DataSource IsNot Nothing))
+            Assert.True(NoviNaServeru(Sub() Klik(n.btnNovoZaglavlje)))
+            Assert.True(SacekajDok(Function() n.GVZag.RowCount = 1))
+            ZatvoriPoruke(Sub() Klik(n.btnNovaStavka))
+            For Each s In {({"A1", 5D}), ({"A2", 7D})}
+                Unesi(n.txtSifra, CStr(s(0)))
+                n.ceInvStanje.EditValue = s(1)
+                Unesi(n.ceInvStanje, CStr(s(1)))
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(n.btnSnimiSta)))
+            Next
+            Assert.True(SacekajDok(Function() n.GVSta.RowCount = 2))
+            ZatvoriPoruke(Sub() Klik(n.btnOtkaziSta))
+            Sacekaj(10)
+            ZatvoriPoruke(Sub() n.Close())
+
+            Dim u = Otvori(Of InventuraStanjeUpitna)(f, f.rpPRO, f.btnPROInventuraStanje)
+            Ucitana(u)
+            Assert.Equal(1, u.gvInventure.RowCount)
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(u.btnUcitaj)))
+            u.gvInventure.SelectRow(0)
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(u.btnUcitaj)))
+            Assert.Equal({"A1|5", "A2|7"}, Enumerable.Range(0, u.gvStanje.RowCount).Select(Function(i) u.gvStanje.GetRowCellValue(i, "RMS_SIFRA") & "|" & CDec(u.gvStanje.GetRowCellValue(i, "STANJE")).ToString("0.##")).ToArray())
+            ZatvoriPoruke(Sub() u.Close())
         End Using
     End Sub
 
