@@ -12,12 +12,14 @@
 ' chosen warehouses, partners (by till PLU) and groups in the period, summed by the grouping fields and article); the
 ' inventories of a warehouse kind (PopulateGridInventuraStanje: headers of kinds 8x) and the stock from them
 ' (ReportInventuraStanje: each article's counted quantity in the chosen inventories, plus what came in and less what
-' went out of the first one's warehouse after its day, up to the day asked).
+' went out of the first one's warehouse after its day, up to the day asked) and the material used (Utrosak_Materijala_
+' Proizvoda: the work orders' (kind 95) material lines in the period of one material, or of the products of one code,
+' each with its quantity and the product it is for with the product's quantity).
 Partial Public Class Store
 
     ''' <summary>The answer of one of these inquiries, or Nothing for any other operation.</summary>
     Private Function Upiti(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
-        If Not {"Report_MinMax", "Report_TopArtikli", "Report_KarticeRM_Byte", "Report_TKU", "RM_KarticeRobe_Report_PS", "RM_KarticeRobe_Report_Sint_PS", "RM_Lista_Partnera", "Report_ProdajaPoKupcima", "PopulateGridInventuraStanje", "ReportInventuraStanje"}.Contains(op.Name) Then Return Nothing
+        If Not {"Report_MinMax", "Report_TopArtikli", "Report_KarticeRM_Byte", "Report_TKU", "RM_KarticeRobe_Report_PS", "RM_KarticeRobe_Report_Sint_PS", "RM_Lista_Partnera", "Report_ProdajaPoKupcima", "PopulateGridInventuraStanje", "ReportInventuraStanje", "Utrosak_Materijala_Proizvoda"}.Contains(op.Name) Then Return Nothing
         If op.Name = "Report_KarticeRM_Byte" Then
             ' The cards' lines as Report_KarticeRM gives them (no code named: every article's).
             Dim plu = Convert.ToString(ulaz("NizSifriPlu")).Trim()
@@ -202,6 +204,22 @@ Partial Public Class Store
                     Dim ulazi = promet.Where(Function(x) Convert.ToString(x("RMS_SIFRA")) = sifra).Sum(Function(x) broj(x, "RMS_ULAZ"))
                     Dim izlazi = promet.Where(Function(x) Convert.ToString(x("RMS_SIFRA")) = sifra).Sum(Function(x) broj(x, "RMS_IZLAZ"))
                     t.Rows.Add(sifra, polje(artikal(sifra), "ART_NAZIV"), popisano, ulazi, izlazi, popisano + ulazi - izlazi)
+                Next
+                Return New Dictionary(Of String, Object) From {{"", izvjestaj}, {"sMessage", ""}}
+            End If
+            If op.Name = "Utrosak_Materijala_Proizvoda" Then
+                Dim sifra = Convert.ToString(ulaz("Sifra")), proizvod = CInt(ulaz("isProizvod")) = 1
+                Dim odDana = CDate(ulaz("Od_Datuma")).Date, doDana = CDate(ulaz("Do_Datuma")).Date
+                Dim proizvodi = If(robno IsNot Nothing AndAlso robno.Tables.Contains("tblRNProizvodi"), robno.Tables("tblRNProizvodi").Rows.Cast(Of DataRow)().ToList(), New List(Of DataRow))
+                Dim zaProizvod = Function(s As DataRow) proizvodi.FirstOrDefault(Function(x) Convert.ToString(x("RMS_ID")) = Convert.ToString(polje(s, "RMS_OTACID")))
+                t = izvjestaj.Tables.Add("Utrosak")
+                For Each k In {"SIFRA_MAT", "NAZIV_MAT", "JM_MAT", "IZLAZ_MAT", "SIFRA_PRO", "NAZIV_PRO", "JM_PRO", "ULAZ_PRO"}
+                    t.Columns.Add(k, If(k.StartsWith("IZLAZ") OrElse k.StartsWith("ULAZ"), GetType(Decimal), GetType(String)))
+                Next
+                For Each s In stavke.Where(Function(x) Convert.ToString(polje(zag(x), "RMZ_VD")) = "95" AndAlso datum(x) >= odDana AndAlso datum(x) <= doDana AndAlso
+                                                   If(proizvod, Convert.ToString(polje(zaProizvod(x), "RMS_SIFRA")) = sifra, Convert.ToString(x("RMS_SIFRA")) = sifra)).OrderBy(Function(x) datum(x)).ThenBy(Function(x) CInt(x("RMS_ID")))
+                    Dim p = zaProizvod(s), m = artikal(s("RMS_SIFRA")), a = artikal(polje(p, "RMS_SIFRA"))
+                    t.Rows.Add(s("RMS_SIFRA"), polje(m, "ART_NAZIV"), polje(m, "ART_JM"), broj(s, "RMS_IZLAZ"), polje(p, "RMS_SIFRA"), polje(a, "ART_NAZIV"), polje(a, "ART_JM"), broj(p, "RMS_ULAZ"))
                 Next
                 Return New Dictionary(Of String, Object) From {{"", izvjestaj}, {"sMessage", ""}}
             End If

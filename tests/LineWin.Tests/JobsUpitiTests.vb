@@ -436,6 +436,79 @@ Public Class JobsUpitiTests
         End Using
     End Sub
 
+    ' The screen's header list as its last load left it (the load runs on a thread of its own and binds on the screen's).
+    Private Shared Function Ucitan(ByVal forma As Form) As Boolean
+        Dim polje = Function(ime As String) forma.GetType().GetField(ime, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(forma)
+        Dim grid = CType(forma.GetType().GetField("_GCZag", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(forma), DevExpress.XtraGrid.GridControl)
+        Return SacekajDok(Function() polje("dtZag") IsNot Nothing AndAlso grid.DataSource Is polje("dtZag") AndAlso (polje("populateThread") Is Nothing OrElse Not CType(polje("populateThread"), Threading.Thread).IsAlive))
+    End Function
+
+    ' The product dialog a work order opens (modal): the code and quantity typed, then its save.
+    Private Shared Function Proizvod(ByVal otvori As Action, ByVal sifra As String, ByVal kolicina As Decimal) As Integer
+        Dim upisano = 0
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim d = Application.OpenForms.OfType(Of RadniNalogArtikalForm)().FirstOrDefault()
+                                   If d Is Nothing OrElse upisano > 0 Then Exit Sub
+                                   upisano = 1
+                                   d.txtSifra.Text = sifra
+                                   Dim e As New CancelEventArgs()
+                                   GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(d.txtSifra, New Object() {e})
+                                   GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(d.txtSifra, New Object() {EventArgs.Empty})
+                                   d.ceKolicinaA.EditValue = kolicina
+                                   Klik(d.btnSnimi)
+                                   If d.Visible Then d.Close()
+                               End Sub
+            t.Start()
+            otvori()
+            t.Stop()
+        End Using
+        Return upisano
+    End Function
+
+    ' The material used (btnPROUtroseniMaterijal): a work order of production warehouse 3 made through its screen (product
+    ' A1 10, material A2 3 for it); without a code it warns; the material A2 shows its 3 used for A1 (10); the product A1
+    ' shows the material A2 3 it took.
+    <Fact>
+    Public Sub UsedMaterialShowsTheWorkOrdersMaterialAndItsProduct()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim r = Otvori(Of RadniNalogForm)(f, f.rpPRO, f.btnPRORadniNalozi)
+            Ucitana(r)
+            Assert.True(Ucitan(r))
+            ZatvoriPoruke(Sub() Klik(r.btnNovoZaglavlje))
+            r.LookUpSkladistaNa.EditValue = 3S
+            Assert.Equal(1, Proizvod(Sub() Klik(r.btnNoviArtikal), "A1", 10D))
+            r.txtBroj.Text = "1"
+            Assert.True(Ucitan(r))
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(r.btnSnimiZag)))
+            Assert.True(SacekajDok(Function() r.GVZag.RowCount = 1 AndAlso CInt(r.GVZag.GetFocusedRowCellValue(r.colRMZ_ID)) > 0))
+            Assert.True(SacekajDok(Function() r.LookUpZaSifru.Properties.DataSource IsNot Nothing AndAlso CType(r.LookUpZaSifru.Properties.DataSource, DataTable).Rows.Count = 1))
+            ZatvoriPoruke(Sub() Klik(r.btnNovaStavka))
+            Unesi(r.txtSifra, "A2")
+            r.ceKolicina.EditValue = 3D
+            Unesi(r.ceKolicina, "3")
+            r.LookUpZaSifru.EditValue = CType(r.LookUpZaSifru.Properties.DataSource, DataTable).Rows(0)("RMS_ID")
+            Potvrdi(Sub() Klik(r.btnSnimiSta))
+            Assert.True(SacekajDok(Function() r.GVSta.RowCount = 1 AndAlso CInt(r.GVSta.GetRowCellValue(0, "RMS_ID")) > 0))
+            ZatvoriPoruke(Sub() Klik(r.btnOtkaziSta))
+            Sacekaj(10)
+            ZatvoriPoruke(Sub() r.Close())
+
+            Dim u = Otvori(Of UtroseniMaterijalPRO)(f, f.rpPRO, f.btnPROUtroseniMaterijal)
+            Ucitana(u)
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(u.btnOsvjezi)))
+            For Each par In {Tuple.Create(CShort(0), "A2"), Tuple.Create(CShort(1), "A1")}
+                Unesi(u.txtSifra, par.Item2)
+                u.rgVrsta.EditValue = par.Item1
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(u.btnOsvjezi)))
+                Assert.Equal({"A2|3|A1|10"}, Enumerable.Range(0, u.GView.RowCount).Select(Function(i) String.Join("|", u.GView.GetRowCellValue(i, "SIFRA_MAT"), CDec(u.GView.GetRowCellValue(i, "IZLAZ_MAT")).ToString("0.##"),
+                                                                                                                   u.GView.GetRowCellValue(i, "SIFRA_PRO"), CDec(u.GView.GetRowCellValue(i, "ULAZ_PRO")).ToString("0.##"))).ToArray())
+            Next
+            ZatvoriPoruke(Sub() u.Close())
+        End Using
+    End Sub
+
     ' The FU page's inquiries over a service invoice (F-1 to K1: U1 2 x 50, U2 3 x 30): the invoices' turnover
     ' (btnFUPrometFaktura) lists F-1 with its selling value 190; the services' cards (btnFUKarticeUsluga) show its two
     ' lines out; the services' turnover (btnFUPrometUsluga) U1 2 and U2 3; the services' trade book (btnFUTKU2) the
