@@ -357,7 +357,7 @@ Public Class JobsUpitiTests
     ' The sales by buyer (btnVPProdajaPoKupcima) and the purchases by supplier (btnVPUlaziPoDobavljacima): one screen,
     ' the item gives the partners' kind. The buyers' list has K1 (the invoice's), the suppliers' D1 (the calculation's);
     ' with no partner ticked it warns; the sales list A1 4 and A2 10 to K1 at the selling price (8.00, 10.00), the
-    ' purchases A1 10 and A2 20 from D1 at their purchase value (12.00 each).
+    ' purchases A1 10 and A2 20 from D1 at their purchase value (12.00 each). The MP and PRO items list their warehouses.
     <Fact>
     Public Sub SalesByBuyerAndPurchasesBySupplierSumTheirDocumentsLines()
         Dokumenti()
@@ -377,6 +377,15 @@ Public Class JobsUpitiTests
                 Dim redovi = Ispisano(p.btnPrintaj)
                 ' Each row: the grouping fields (partner, its name, warehouse, group), the article, its name, quantity, value.
                 Assert.Equal(par.Item3, redovi.Where(Function(r) r.Length > 4 AndAlso r(0) = par.Item2).Select(Function(r) String.Join("|", r(0), r(r.Length - 4), r(r.Length - 2), r(r.Length - 1))).ToArray())
+                ZatvoriPoruke(Sub() p.Close())
+                p.Dispose()
+            Next
+            ' The same items of the MP and PRO pages list their page's warehouses.
+            For Each par In {Tuple.Create(CObj(f.rpMP), CObj(f.btnMPProdajaPoKupcima), "2"), Tuple.Create(CObj(f.rpMP), CObj(f.btnMPUlaziPoDobavljacima), "2"),
+                             Tuple.Create(CObj(f.rpPRO), CObj(f.btnPROProdajaPoKupcima), "3"), Tuple.Create(CObj(f.rpPRO), CObj(f.btnPROUlaziPoDobavljacima), "3")}
+                Dim p = Otvori(Of RMProdajaNabavkaUpitnaForm)(f, par.Item1, par.Item2)
+                Ucitana(p)
+                Assert.Equal(par.Item3, String.Join(",", Enumerable.Range(0, p.GView.RowCount).Select(Function(i) Convert.ToString(p.GView.GetRowCellValue(i, "SKL_ID")))))
                 ZatvoriPoruke(Sub() p.Close())
                 p.Dispose()
             Next
