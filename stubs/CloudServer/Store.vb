@@ -145,7 +145,7 @@ Partial Public Class Store
         ' The goods inquiries, worked out from the goods documents that Roba.vb keeps (Kartice.vb).
         Dim upit = RobniUpiti(op, firma, ulaz)
         If upit IsNot Nothing Then Return upit
-        ' The stock against minimum and maximum, the best-selling articles and the cards as a table (Upiti.vb).
+        ' More goods inquiries from the same documents: min/max, best sellers, value cards, sales by partner, inventories' stock, material used (Upiti.vb).
         Dim upiti = Me.Upiti(op, firma, ulaz)
         If upiti IsNot Nothing Then Return upiti
         ' The goods documents' headers and lines (Roba.vb).
