@@ -4,7 +4,7 @@
 ' articles (Report_TopArtikli: the invoices' lines of the warehouses in the period per article, by quantity, margin or
 ' margin percent) and the cards as a table (Report_KarticeRM_Byte: Report_KarticeRM's lines, of every article when no
 ' code is named, as the bytes of a data set) and the services' trade book (Report_TKU: each invoice of the warehouse in
-' the period with its lines' retail value, per article group) and the goods' value cards (RM_KarticeRobe_Report_PS,
+' the period with its service lines' retail value, per article group) and the goods' value cards (RM_KarticeRobe_Report_PS,
 ' ..._Sint_PS: each line of the warehouses' articles of the chosen groups in the period, with its value in and out at
 ' the warehouses' price: selling for wholesale, retail for retail, purchase for production); the partners of a kind
 ' (RM_Lista_Partnera: those on documents whose partner account is of that account type, 152 buyers, 153 suppliers)
@@ -73,7 +73,7 @@ Partial Public Class Store
                 Return New Dictionary(Of String, Object) From {{"", izvjestaj}, {"sMessage", ""}}
             End If
             If op.Name = "Report_TKU" Then
-                ' Each invoice (kinds 2x) of the warehouse in the period, by date, with its lines' retail value per article group.
+                ' Each invoice (kinds 2x) of the warehouse in the period, by date, with its service lines' (ART_VRSTA 347) retail value per article group.
                 Dim sklad = Convert.ToString(ulaz("Sklad")), odDana = CDate(ulaz("OdDat")).Date, doDana = CDate(ulaz("DoDat")).Date
                 Dim grupe = Redovi(Kept(firma, "GrupeArtikala", False))
                 Dim partneri = Redovi(Kept(firma, "Partneri", False))
@@ -83,7 +83,7 @@ Partial Public Class Store
                     t.Columns.Add(k)
                 Next
                 t.Columns.Add("RMS_IZLAZMPV", GetType(Decimal))
-                For Each g In stavke.Where(Function(s) vrsta(s) = 2 AndAlso skladiste(s) = sklad AndAlso datum(s) >= odDana AndAlso datum(s) <= doDana).
+                For Each g In stavke.Where(Function(s) vrsta(s) = 2 AndAlso skladiste(s) = sklad AndAlso datum(s) >= odDana AndAlso datum(s) <= doDana AndAlso Convert.ToString(polje(artikal(s("RMS_SIFRA")), "ART_VRSTA")) = "347").
                         GroupBy(Function(s) Tuple.Create(CInt(s("RMZ_ID")), Convert.ToString(polje(artikal(s("RMS_SIFRA")), "ART_GRUPA")))).OrderBy(Function(x) datum(x.First())).ThenBy(Function(x) x.Key.Item1)
                     Dim z = zag(g.First())
                     Dim grupa = grupe.FirstOrDefault(Function(x) Convert.ToString(x("AGP_ID")) = g.Key.Item2)

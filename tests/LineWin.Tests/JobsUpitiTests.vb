@@ -520,8 +520,8 @@ Public Class JobsUpitiTests
 
     ' The FU page's inquiries over a service invoice (F-1 to K1: U1 2 x 50, U2 3 x 30): the invoices' turnover
     ' (btnFUPrometFaktura) lists F-1 with its selling value 190; the services' cards (btnFUKarticeUsluga) show its two
-    ' lines out; the services' turnover (btnFUPrometUsluga) U1 2 and U2 3; the services' trade book (btnFUTKU2) the
-    ' invoice with its retail value (222.30).
+    ' lines out; the services' turnover (btnFUPrometUsluga) U1 2 and U2 3; the services' trade book (btnFUTKU2, and
+    ' btnVPTKU on warehouse 1) the invoice with its retail value (222.30).
     <Fact>
     Public Sub ServiceInquiriesShowTheServiceInvoice()
         FakturaUsluga()
@@ -549,13 +549,21 @@ Public Class JobsUpitiTests
             Assert.Equal({"U1|" & Kol(2), "U2|" & Kol(3)}, redovi.Where(Function(r) {"U1", "U2"}.Contains(r(0))).Select(Function(r) r(0) & "|" & r(2)).ToArray())
             ZatvoriPoruke(Sub() u.Close())
 
-            Dim tk = Otvori(Of RMTrgKnjigeUpitnaForm)(f, f.rpFU, f.btnFUTKU2)
-            Ucitana(tk)
-            tk.deOdDatum.EditValue = New Date(Today.Year, Today.Month, 1)
-            tk.deDoDatum.EditValue = Today
-            redovi = Ispisano(tk.btnPrintaj)
-            Assert.Contains(redovi, Function(r) r.Length >= 4 AndAlso r(2).StartsWith("F-1") AndAlso r(r.Length - 1) = FormatNumber(222.3, 2))
-            ZatvoriPoruke(Sub() tk.Close())
+            ' The services' trade book of the FU page and of the VP, MP and PRO pages (btnVPTKU, btnMPTKU, btnPROTKU: the same
+            ' screen on their page's warehouses, the first one focused).
+            For Each par In {Tuple.Create(CObj(f.rpFU), CObj(f.btnFUTKU2), "1"), Tuple.Create(CObj(f.rpVP), CObj(f.btnVPTKU), "1,4"), Tuple.Create(CObj(f.rpMP), CObj(f.btnMPTKU), "2"), Tuple.Create(CObj(f.rpPRO), CObj(f.btnPROTKU), "3")}
+                Dim tk = Otvori(Of RMTrgKnjigeUpitnaForm)(f, par.Item1, par.Item2)
+                Ucitana(tk)
+                Assert.Equal(par.Item3, String.Join(",", Enumerable.Range(0, tk.GView.RowCount).Select(Function(i) Convert.ToString(tk.GView.GetRowCellValue(i, "SKL_ID")))))
+                If par.Item3.StartsWith("1") Then
+                    tk.deOdDatum.EditValue = New Date(Today.Year, Today.Month, 1)
+                    tk.deDoDatum.EditValue = Today
+                    redovi = Ispisano(tk.btnPrintaj)
+                    Assert.Contains(redovi, Function(r) r.Length >= 4 AndAlso r(2).StartsWith("F-1") AndAlso r(r.Length - 1) = FormatNumber(222.3, 2))
+                End If
+                ZatvoriPoruke(Sub() tk.Close())
+                tk.Dispose()
+            Next
         End Using
     End Sub
 
