@@ -218,6 +218,9 @@ Partial Public Class Store
         ' A service invoice's print data (PrintFaktura_FU): its kept header and lines, one row a line, under the names the report reads.
         If op.Name = "PrintFaktura_FU" Then Return New Dictionary(Of String, Object) From {{"", IspisFakture(firma, CInt(ulaz("FazID")))}}
         ' The hotel's settings, the visit window's lookups and the guest lists are made from the kept property, rooms, room types and categories, articles, prices and stays.
+        ' The front desk, the journal, a partner's balance and the folio (Hotel.vb).
+        Dim obracun = If(op.Contract = "ICloudHotel", HotelObracun(firma, op, ulaz), Nothing)
+        If obracun IsNot Nothing Then Return obracun
         Dim hotelski = If(op.Contract = "ICloudHotel", Hotel(firma, op, ulaz), Nothing)
         If hotelski IsNot Nothing Then Return hotelski
         ' A customer order's print data (PrintNarudzba): as an invoice's, the quantity and amounts from the order lines' ULAZ columns.

@@ -1,0 +1,167 @@
+' Stand-in cloud server: the hotel's answers computed from what the program kept (the property's rooms, room types and
+' categories, the stays of PosjeteSingleWin, family "Posjete", and the journal lines that the extras and the cash desk
+' save, family "Zurnal"): the front desk's rooms and stays (FrontDesk_PopulateSC) and its type|category list, the
+' journal's save, lines and list (Zurnal_Snimi / Zurnal_Load / Zurnal_PopulateGrid), a partner's balance
+' (Posjete_getSaldo: its stays' journal debit less credit), the folio's guests and bill (Folio_PopulateGCGosti /
+' Folio_PopulateFolio) and the cash desk's ways of payment (Blagajna_PopulateRepositoryNacinPlacanja).
+Imports System.Reflection
+
+Partial Public Class Store
+
+    ''' <summary>The answer of one of the hotel's computed operations, or Nothing for any other operation.</summary>
+    Private Function HotelObracun(firma As String, op As Operacija, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        If Not {"FrontDesk_PopulateSC", "FrontDesk_PopulateTipKat", "Zurnal_Snimi", "Zurnal_Load", "Zurnal_PopulateGrid", "Posjete_getSaldo", "Folio_PopulateGCGosti", "Folio_PopulateFolio", "Blagajna_PopulateRepositoryNacinPlacanja"}.Contains(op.Name) Then Return Nothing
+        Dim redovi = Function(porodica As String) As List(Of DataRow)
+                         Dim ds = Kept(firma, porodica, False)
+                         Return If(ds Is Nothing OrElse ds.Tables.Count = 0, New List(Of DataRow), ds.Tables(0).Rows.Cast(Of DataRow)().ToList())
+                     End Function
+        Dim s = Function(v As Object) Convert.ToString(v)
+        Dim broj = Function(v As Object) If(v Is Nothing OrElse IsDBNull(v), 0D, Convert.ToDecimal(v))
+        Dim vrijednost = Function(k As String) If(ulaz.ContainsKey(k), ulaz(k), Nothing)
+        Dim izlaz As New Dictionary(Of String, Object)
+        For Each p In op.Params.Where(Function(x) x.IsByRef)
+            izlaz(p.Name) = If(p.Type Is GetType(String), "", Nothing)
+        Next
+        Dim odgovor As New DataSet(op.Name)
+        SyncLock _lock
+            Dim posjete = redovi("Posjete").Where(Function(r) vrijednost("ObjekatID") Is Nothing OrElse s(r("POSS_OBJEKATID")) = s(vrijednost("ObjekatID"))).ToList()
+            Dim posjeta = Function(id As Object) redovi("Posjete").FirstOrDefault(Function(r) s(r("POSS_ID")) = s(id))
+            Dim sobe = redovi("Sobe")
+            Dim zurnal = redovi("Zurnal")
+            ' A stay's days: its stay, else its reservation.
+            Dim dan = Function(r As DataRow, bor As String, rez As String) CDate(If(IsDBNull(r(bor)), r(rez), r(bor)))
+            ' The journal lines of the partner's stays (as its company or its guest).
+            Dim linijePartnera = Function(partner As String) zurnal.Where(Function(z)
+                                                                             Dim p = posjeta(z("Z_POSS_ID"))
+                                                                             Return p IsNot Nothing AndAlso partner <> "" AndAlso (s(p("POSS_FIRMAID")) = partner OrElse s(p("POSS_OSOBAID")) = partner)
+                                                                         End Function).ToList()
+            Select Case op.Name
+                Case "FrontDesk_PopulateTipKat"
+                    ' The all-rooms row ("0"), then each type|category the property's rooms have.
+                    Dim t = odgovor.Tables.Add("TipKat")
+                    t.Columns.Add("VM") : t.Columns.Add("DM")
+                    t.Rows.Add("0", "<*>")
+                    For Each k In sobe.Where(Function(r) s(r("ObjekatID")) = s(vrijednost("ObjekatID"))).Select(Function(r) s(r("Tip")) & "|" & s(r("Kat"))).Distinct()
+                        t.Rows.Add(k, k.Replace("|", " "))
+                    Next
+                Case "FrontDesk_PopulateSC"
+                    ' The property's rooms of the type and category ("%" any) as resources, its stays in them as appointments.
+                    Dim tip = s(vrijednost("tmpTipID")), kat = s(vrijednost("tmpKatID"))
+                    Dim sb = odgovor.Tables.Add("Sobe")
+                    For Each k In {"MyId", "MyCaption", "MyTipID", "MyKatID", "MyHCStatus", "MyMTStatus", "MyPOStatus"}
+                        sb.Columns.Add(k)
+                    Next
+                    sb.Columns.Add("SEMAFOR", GetType(Integer)) : sb.Columns.Add("MySlika", GetType(Byte()))
+                    For Each r In sobe.Where(Function(x) s(x("ObjekatID")) = s(vrijednost("ObjekatID")) AndAlso (tip = "%" OrElse s(x("Tip")) = tip) AndAlso (kat = "%" OrElse s(x("Kat")) = kat)).OrderBy(Function(x) s(x("Broj")))
+                        sb.Rows.Add(r("ID"), r("Broj"), r("Tip"), r("Kat"), "0", "0", "0", 1)
+                    Next
+                    Dim rez = odgovor.Tables.Add("Rez")
+                    For Each k In {"MyStart", "MyEnd"}
+                        rez.Columns.Add(k, GetType(Date))
+                    Next
+                    For Each k In {"MySubject", "MyLocation", "MyResourceId", "MyDescription", "MyRecurrenceInfo", "MyFirmaID", "MyGrupaID"}
+                        rez.Columns.Add(k)
+                    Next
+                    For Each k In {"MyLabel", "MyStavkaID", "MyStatusStavkeID", "MyBoja"}
+                        rez.Columns.Add(k, GetType(Integer))
+                    Next
+                    Dim firmaGosta = s(vrijednost("tmpFirmaID")), grupa = CInt(broj(vrijednost("tmpGrupaID")))
+                    For Each p In posjete.Where(Function(x) Not IsDBNull(x("POSS_SOB_ID")) AndAlso sb.Select("MyId = '" & s(x("POSS_SOB_ID")) & "'").Length > 0 AndAlso (firmaGosta = "" OrElse s(x("POSS_FIRMAID")) = firmaGosta) AndAlso (grupa = 0 OrElse CInt(broj(x("POSS_GRUPAID"))) = grupa))
+                        Dim soba = sb.Select("MyId = '" & s(p("POSS_SOB_ID")) & "'")(0)
+                        rez.Rows.Add(dan(p, "POSS_ODBOR", "POSS_ODREZ"), dan(p, "POSS_DOBOR", "POSS_DOREZ"), p("POSS_OSOBAIME"), soba("MyCaption"), p("POSS_SOB_ID"), p("POSS_NAPOMENAREZ"), DBNull.Value, p("POSS_FIRMAID"), p("POSS_GRUPAID"),
+                                     If(True.Equals(p("POSS_CHECKIN")), 1, 0), p("POSS_ID"), p("POSS_STATUSSTAVKE"), 0)
+                    Next
+                Case "Zurnal_Snimi"
+                    ' The line object's values (named without the Pnn_ prefix), a new line under the next id.
+                    Dim ds = Kept(firma, "Zurnal", True)
+                    If ds.Tables.Count = 0 Then
+                        Dim nova = ds.Tables.Add("tblZurnal")
+                        For Each p In Polja(ulaz("cZ").GetType())
+                            nova.Columns.Add(p.Name.Substring(4), If(Nullable.GetUnderlyingType(p.PropertyType), p.PropertyType))
+                        Next
+                    End If
+                    Dim t = ds.Tables(0)
+                    Dim red = t.NewRow()
+                    For Each p In Polja(ulaz("cZ").GetType())
+                        Dim v = p.GetValue(ulaz("cZ"))
+                        red(p.Name.Substring(4)) = If(v Is Nothing OrElse Date.MinValue.Equals(v), DBNull.Value, v)
+                    Next
+                    If CInt(red("Z_ID")) <= 0 Then red("Z_ID") = NajveciId(ds) + 1
+                    Dim stari = t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) CInt(r("Z_ID")) = CInt(red("Z_ID")))
+                    If stari IsNot Nothing Then t.Rows.Remove(stari)
+                    t.Rows.Add(red)
+                    izlaz("") = CInt(red("Z_ID"))
+                    Return izlaz
+                Case "Zurnal_Load", "Zurnal_PopulateGrid"
+                    ' The lines with their stay's guest, company and room, the service's name and unit and the way of payment's name:
+                    ' one line by id (Zurnal_Load), else the property's of the stay (0 or less: all), kind (-1: all) and period.
+                    Dim ds = Kept(firma, "Zurnal", False)
+                    Dim t = If(ds Is Nothing OrElse ds.Tables.Count = 0, New DataTable("tblZurnal"), ds.Tables(0).Clone())
+                    For Each k In {"OBJEKATID", "Soba", "Subject", "Naziv", "JM", "Source", "UserName", "NP_NAZIV", "POSS_OSOBAIME", "POSS_OSOBAID", "POSS_FIRMAID", "POSS_AGENCIJAID", "POSS_GRUPAID", "POSS_SOB_ID", "POSS_STATUSSTAVKE", "FirmaNaziv", "AgencijaNaziv", "POG_NAZIV", "Z_FAKTURA_ID"}.Where(Function(x) Not t.Columns.Contains(x))
+                        t.Columns.Add(k)
+                    Next
+                    Dim posjetaId = CInt(broj(vrijednost("POSS_ID"))), vrsta = CInt(If(vrijednost("VrstaID"), -1))
+                    Dim artikli = redovi("Artikli"), nacini = redovi("NaciniPlacanja")
+                    For Each z In zurnal
+                        If op.Name = "Zurnal_Load" Then
+                            If s(z("Z_ID")) <> s(vrijednost("Z_ID")) Then Continue For
+                        Else
+                            Dim datum = CDate(z("Z_DATUM")).Date
+                            If s(z("Z_ObjekatID")) <> s(vrijednost("ObjekatID")) OrElse (posjetaId > 0 AndAlso CInt(z("Z_POSS_ID")) <> posjetaId) OrElse (vrsta <> -1 AndAlso CInt(z("Z_SOURCE")) <> vrsta) OrElse
+                               datum < CDate(vrijednost("Datum")).Date OrElse datum > CDate(vrijednost("DoDatum")).Date Then Continue For
+                        End If
+                        Dim red = t.NewRow()
+                        For i = 0 To z.Table.Columns.Count - 1
+                            red(i) = z(i)
+                        Next
+                        red("OBJEKATID") = z("Z_ObjekatID")
+                        Dim p = posjeta(z("Z_POSS_ID"))
+                        If p IsNot Nothing Then
+                            For Each k In {"POSS_OSOBAIME", "POSS_OSOBAID", "POSS_FIRMAID", "POSS_AGENCIJAID", "POSS_GRUPAID", "POSS_SOB_ID", "POSS_STATUSSTAVKE"}
+                                red(k) = p(k)
+                            Next
+                            red("Subject") = p("POSS_OSOBAIME")
+                            red("Soba") = sobe.Where(Function(x) s(x("ID")) = s(p("POSS_SOB_ID"))).Select(Function(x) s(x("Broj"))).FirstOrDefault()
+                        End If
+                        Dim a = artikli.FirstOrDefault(Function(x) s(x("ART_SIFRA")) = s(z("Z_SIFRA")))
+                        If a IsNot Nothing Then red("Naziv") = a("ART_NAZIV") : red("JM") = a("ART_JM")
+                        red("NP_NAZIV") = nacini.Where(Function(x) s(x(0)) = s(z("Z_NP_ID"))).Select(Function(x) s(x("NP_NAZIV"))).FirstOrDefault()
+                        t.Rows.Add(red)
+                    Next
+                    odgovor.Tables.Add(t)
+                Case "Posjete_getSaldo"
+                    ' What the partner owes: its stays' journal debit less their credit.
+                    izlaz("") = linijePartnera(s(vrijednost("PartnerID"))).Sum(Function(z) broj(z("Z_DUGUJE")) - broj(z("Z_POTRAZUJE")))
+                    Return izlaz
+                Case "Blagajna_PopulateRepositoryNacinPlacanja"
+                    ' The kept ways of payment: id (VM), name (DM, NP_NAZIV).
+                    Dim t = odgovor.Tables.Add("NacinPlacanja")
+                    t.Columns.Add("VM", GetType(Integer)) : t.Columns.Add("DM") : t.Columns.Add("NP_NAZIV")
+                    For Each r In redovi("NaciniPlacanja")
+                        t.Rows.Add(r("NP_ID"), r("NP_NAZIV"), r("NP_NAZIV"))
+                    Next
+                Case "Folio_PopulateGCGosti"
+                    ' The partners of the stays (guest or company): code (KONTO) and name.
+                    Dim t = odgovor.Tables.Add("Gosti")
+                    t.Columns.Add("KONTO") : t.Columns.Add("NAZIV")
+                    Dim partneri = redovi("Partneri")
+                    For Each k In redovi("Posjete").SelectMany(Function(p) {s(p("POSS_OSOBAID")), s(p("POSS_FIRMAID"))}).Where(Function(x) x <> "").Distinct().OrderBy(Function(x) x)
+                        t.Rows.Add(k, partneri.Where(Function(x) s(x("P_SIFRA")) = k).Select(Function(x) s(x("P_NAZIV"))).FirstOrDefault())
+                    Next
+                Case "Folio_PopulateFolio"
+                    ' The partner's bill: a line per journal line of its stays (date, service, quantity, debit, credit), then the balance.
+                    Dim linije = linijePartnera(s(vrijednost("PartnerID"))).OrderBy(Function(z) CDate(z("Z_DATUM"))).ToList()
+                    Dim tekst As New Text.StringBuilder(s(vrijednost("PartnerID")) & " " & s(vrijednost("PartnerNaziv")) & vbCrLf)
+                    For Each z In linije
+                        tekst.AppendLine(String.Join(vbTab, CDate(z("Z_DATUM")).ToShortDateString(), s(z("Z_SIFRA")), s(z("Z_OPIS")), broj(z("Z_KOL")).ToString("0.##"), broj(z("Z_DUGUJE")).ToString("0.00"), broj(z("Z_POTRAZUJE")).ToString("0.00")))
+                    Next
+                    tekst.Append("Saldo" & vbTab & linije.Sum(Function(z) broj(z("Z_DUGUJE")) - broj(z("Z_POTRAZUJE"))).ToString("0.00"))
+                    izlaz("") = tekst.ToString()
+                    Return izlaz
+            End Select
+        End SyncLock
+        izlaz("") = odgovor
+        Return izlaz
+    End Function
+
+End Class

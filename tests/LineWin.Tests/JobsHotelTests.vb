@@ -1,0 +1,327 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports LineWin
+
+' The hotel page's jobs not run before (front desk, invoices of the stays, folio and balance, cash desk, journal, lists,
+' rates and the reports): the main window started as after sign-in with the hotel licence flag given (as
+' JobsHotelSVTests), the property made the front desk through its own list, the ribbon click of MainForm opens the
+' screen, and the stand-in cloud server (stubs/CloudServer, in-process on 127.0.0.1) keeps and computes the answers.
+Public Class JobsHotelTests
+    Implements IDisposable
+
+    Private ReadOnly server As CloudServer.Server
+
+    Public Sub New()
+        ' The code lists' local copies in a folder of these tests' own (the tests of other parts keep theirs).
+        gMyDocFolder = Dokumenti.Value & "\"
+        Prijavi()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, Skladista(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+    End Sub
+
+    ''' <summary>A seed folder with the company's retail and wholesale warehouses (the program has no save of a warehouse).</summary>
+    Private Shared Function Skladista() As String
+        Dim folder = Path.Combine(Path.GetTempPath(), "JobsHotelSeed")
+        Directory.CreateDirectory(folder)
+        File.WriteAllText(Path.Combine(folder, "Sklad.xml"), "<Sklad><tblSklad><SKL_ID>10</SKL_ID><SKL_NAZIV>Recepcija</SKL_NAZIV><SKL_VRSTA_SKLADISTA>2</SKL_VRSTA_SKLADISTA><SKL_AKTIVNO>true</SKL_AKTIVNO></tblSklad>" &
+                          "<tblSklad><SKL_ID>11</SKL_ID><SKL_NAZIV>Minibar</SKL_NAZIV><SKL_VRSTA_SKLADISTA>2</SKL_VRSTA_SKLADISTA><SKL_AKTIVNO>true</SKL_AKTIVNO></tblSklad>" &
+                          "<tblSklad><SKL_ID>20</SKL_ID><SKL_NAZIV>Dijelovi VP</SKL_NAZIV><SKL_VRSTA_SKLADISTA>1</SKL_VRSTA_SKLADISTA><SKL_AKTIVNO>true</SKL_AKTIVNO></tblSklad>" &
+                          "<tblSklad><SKL_ID>21</SKL_ID><SKL_NAZIV>Ulje VP</SKL_NAZIV><SKL_VRSTA_SKLADISTA>1</SKL_VRSTA_SKLADISTA><SKL_AKTIVNO>true</SKL_AKTIVNO></tblSklad></Sklad>")
+        ' The hotel's services: articles priced in its front-desk warehouse (10), and a country for the guests.
+        File.WriteAllText(Path.Combine(folder, "Artikli.xml"), "<Artikli><tblArtikli><ART_SIFRA>N1</ART_SIFRA><ART_TARIFA>E</ART_TARIFA><ART_NAZIV>Nocenje</ART_NAZIV><ART_JM>kom</ART_JM><ART_GRUPA>1</ART_GRUPA></tblArtikli>" &
+                          "<tblArtikli><ART_SIFRA>P1</ART_SIFRA><ART_TARIFA>E</ART_TARIFA><ART_NAZIV>Polupansion</ART_NAZIV><ART_JM>kom</ART_JM><ART_GRUPA>1</ART_GRUPA></tblArtikli>" &
+                          "<tblArtikli><ART_SIFRA>M1</ART_SIFRA><ART_NAZIV>Mineralna voda</ART_NAZIV><ART_JM>kom</ART_JM><ART_GRUPA>1</ART_GRUPA><ART_TARIFA>E</ART_TARIFA><ART_VRSTA>0</ART_VRSTA><ART_AKTIVNO>true</ART_AKTIVNO></tblArtikli></Artikli>")
+        File.WriteAllText(Path.Combine(folder, "Tarife.xml"), "<Tarife><tblTarife><TAR_BROJ>E</TAR_BROJ><TAR_NAZIV>PDV 17%</TAR_NAZIV><TAR_POSTO>17</TAR_POSTO><TAR_Aktivno>1</TAR_Aktivno></tblTarife></Tarife>")
+        File.WriteAllText(Path.Combine(folder, "SkladCijene_Stream.xml"), "<SkladCijene_Stream><tblSkladCijene><SKC_SKLADISTE>10</SKC_SKLADISTE><SKC_SIFRA>N1</SKC_SIFRA><SKC_CIJENASA>80</SKC_CIJENASA><SKC_AKTIVNO>1</SKC_AKTIVNO></tblSkladCijene>" &
+                          "<tblSkladCijene><SKC_SKLADISTE>10</SKC_SKLADISTE><SKC_SIFRA>P1</SKC_SIFRA><SKC_CIJENASA>110</SKC_CIJENASA><SKC_AKTIVNO>1</SKC_AKTIVNO></tblSkladCijene>" &
+                          "<tblSkladCijene><SKC_SKLADISTE>11</SKC_SKLADISTE><SKC_SIFRA>M1</SKC_SIFRA><SKC_NC>2</SKC_NC><SKC_CIJENABEZ>2.99</SKC_CIJENABEZ><SKC_CIJENASA>3.5</SKC_CIJENASA><SKC_AKTIVNO>1</SKC_AKTIVNO></tblSkladCijene></SkladCijene_Stream>")
+        ' The construction work types (the program reads them, it has no save of them).
+        File.WriteAllText(Path.Combine(folder, "NormeVrsteRadova.xml"), "<NormeVrsteRadova><tblVrsteRadova><VR_ID>03</VR_ID><VR_NAZIV>Zemljani radovi</VR_NAZIV></tblVrsteRadova>" &
+                          "<tblVrsteRadova><VR_ID>04</VR_ID><VR_NAZIV>Betonski radovi</VR_NAZIV></tblVrsteRadova></NormeVrsteRadova>")
+        ' The guests (partners), the minibar's drink priced in its warehouse (11) and a way of payment.
+        File.WriteAllText(Path.Combine(folder, "Partneri.xml"), "<Partneri><tblPartneri><P_SIFRA>G1</P_SIFRA><P_NAZIV>Ana Anic</P_NAZIV></tblPartneri><tblPartneri><P_SIFRA>G2</P_SIFRA><P_NAZIV>Marko Maric</P_NAZIV></tblPartneri></Partneri>")
+        File.WriteAllText(Path.Combine(folder, "NaciniPlacanja.xml"), "<NaciniPlacanja><tblNaciniPlacanja><NP_ID>1</NP_ID><NP_NAZIV>Gotovina</NP_NAZIV></tblNaciniPlacanja></NaciniPlacanja>")
+        File.WriteAllText(Path.Combine(folder, "Drzave.xml"), "<Drzave><tblDrzave><DRZAVA_ID>1</DRZAVA_ID><DR_IME>Bosna i Hercegovina</DR_IME><DR_AKTIVNO>1</DR_AKTIVNO></tblDrzave></Drzave>")
+        Return folder
+    End Function
+
+    Private Shared ReadOnly Dokumenti As New Lazy(Of String)(Function()
+                                                                 Dim d = Path.Combine(Path.GetTempPath(), "JobsHotelDocs")
+                                                                 If Directory.Exists(d) Then Directory.Delete(d, True)
+                                                                 Return d
+                                                             End Function)
+
+    ''' <summary>Lets the main window's code-list loads on worker threads finish.</summary>
+    Private Shared Sub SacekajUcitavanja()
+        Dim najvise, io, slobodno As Integer
+        Threading.ThreadPool.GetMaxThreads(najvise, io)
+        Sacekaj(5)
+        SacekajDok(Function()
+                       Threading.ThreadPool.GetAvailableThreads(slobodno, io)
+                       Return najvise - slobodno <= 1
+                   End Function)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        SacekajUcitavanja()
+        server.Stop()
+    End Sub
+
+    ''' <summary>The main window as the program starts it for the signed-in user, then the licence flags of the pages.</summary>
+    Private Shared Function Glavna() As MainForm
+        gAutoLoginKorisnik = "admin"
+        gAutoLoginPassword = "admin123"
+        Dim f As New MainForm
+        ZatvoriPoruke(Sub() f.Show())
+        GL_HOTEL = 1 : GL_REAL = 1 : GL_BUILD = 1 : GL_SERVISI = 1
+        f.DefinicijaPravaPoLicenci()
+        SacekajUcitavanja()
+        Return f
+    End Function
+
+    ''' <summary>
+    ''' Opens an MDI screen from a ribbon command whose caption its group shares (SV "postavke", BUILD "normativi"): the page's menu holds
+    ''' the group as a submenu of that text, and the command is the item of that text with no submenu of its own.
+    ''' </summary>
+    Private Shared Function OtvoriStavku(Of T As Form)(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As T
+        Dim h = f.Handle
+        Dim svi = Function(items As ToolStripItemCollection) items.OfType(Of ToolStripMenuItem)()
+        Dim stranica = svi(CType(f.RibonAplikacije, MenuStrip).Items).Single(Function(x) x.Text = strana.Text)
+        Dim stavke As New List(Of ToolStripMenuItem)
+        Dim obidji As Action(Of ToolStripItemCollection) = Sub(items)
+                                                               For Each mi In svi(items)
+                                                                   If mi.Text = komanda.Caption AndAlso mi.DropDownItems.Count = 0 Then stavke.Add(mi)
+                                                                   obidji(mi.DropDownItems)
+                                                               Next
+                                                           End Sub
+        obidji(stranica.DropDownItems)
+        stavke.Single().PerformClick()
+        Return f.MdiChildren.OfType(Of T)().Single()
+    End Function
+
+    Private Shared Function Redovi(ByVal g As DevExpress.XtraGrid.Views.Grid.GridView) As List(Of DataRow)
+        Return Enumerable.Range(0, g.RowCount).Select(Function(r) g.GetDataRow(r)).ToList()
+    End Function
+
+    ''' <summary>The hotel property the hotel screens work on, saved and made the front desk through the property list.</summary>
+    Private Shared Sub Hotel(ByVal f As MainForm)
+        Dim o = Otvori(Of ObjektiForm)(f, f.rpHOTEL, f.hotObjekti)
+        Klik(o.btnNovi)
+        o.txtID.Text = "1"
+        o.txtNaziv.Text = "Hotel Jadran"
+        o.cboKonto.EditValue = "10"
+        o.cboKontoMini.EditValue = "11"
+        Klik(o.btnPrintaj)
+        o.GView.FocusedRowHandle = 0
+        Klik(o.btnIzmjeni)
+        Klik(o.cmdDefault)
+        o.Close()
+    End Sub
+
+    ''' <summary>The room types and categories of the property, saved through their own screen.</summary>
+    Private Shared Sub TipoviKategorije(ByVal f As MainForm)
+        For Each par In {({"DBL", "Dvokrevetna"}), ({"LUX", "Lux"})}
+            Dim s = Otvori(Of SobeTipoviForm)(f, f.rpHOTEL, If(par(0) = "DBL", f.hotTipoviSoba, f.hotKategorijeSoba))
+            s.txtID.Text = par(0)
+            s.txtNaziv.Text = par(1)
+            Klik(s.btnSnimi)
+            s.Close()
+        Next
+    End Sub
+
+    ''' <summary>Rooms 101 and 102 of the property, saved through the room list.</summary>
+    Private Shared Sub SobeHotela(ByVal f As MainForm)
+        Dim s = Otvori(Of SobeForm)(f, f.rpHOTEL, f.hotSobe)
+        For Each broj In {"101", "102"}
+            Klik(s.btnNovi)
+            s.txtBroj.Text = broj
+            s.cboTip.EditValue = "DBL"
+            s.cboKat.EditValue = "LUX"
+            Klik(s.btnSnimi)
+        Next
+        s.Close()
+    End Sub
+
+    ''' <summary>Runs the call, closes each modal window it opens and gives the texts those windows showed.</summary>
+    Private Shared Function Poruke(ByVal poziv As Action) As List(Of String)
+        Dim tekstovi As New List(Of String)
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms
+                                       If f.Modal Then
+                                           tekstovi.Add(Tekst(f))
+                                           f.Close()
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+            t.Start()
+            poziv()
+            t.Stop()
+        End Using
+        Return tekstovi
+    End Function
+
+    Private Shared Function Tekst(ByVal c As Control) As String
+        Dim s = c.Text
+        For Each fi In c.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(x) x.FieldType Is GetType(String))
+            s &= " | " & Convert.ToString(fi.GetValue(c))
+        Next
+        For Each d As Control In c.Controls
+            s &= " / " & Tekst(d)
+        Next
+        Return s
+    End Function
+
+    ''' <summary>Raises a control's Validating as leaving it does (the screens look a typed code up there).</summary>
+    Private Shared Sub Napusti(ByVal c As Control)
+        GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {New System.ComponentModel.CancelEventArgs()})
+    End Sub
+
+    ''' <summary>Walk-ins (today to tomorrow, checked in) of the given guests (partners), one a room, saved in the visit window; their stay ids.</summary>
+    Private Shared Function Boravci(ByVal f As MainForm, ByVal gosti As String()) As List(Of Integer)
+        Dim ids As New List(Of Integer)
+        For i = 0 To gosti.Length - 1
+            Dim w As PosjeteSingleWin = Nothing
+            ZatvoriPoruke(Sub() w = Otvori(Of PosjeteSingleWin)(f, f.rpHOTEL, f.hotCheckIn))
+            w.myCallBack = Sub(id, novi) ids.Add(CInt(id))
+            Dim sobe = CType(w.gboSoba.Properties.DataSource, DataTable)
+            w.txtOsobaIme.Text = CStr(CType(w.gboGost.Properties.DataSource, DataTable).Select("VM = '" & gosti(i) & "'")(0)("DM"))
+            w.gboGost.EditValue = gosti(i)
+            w.cboTip.EditValue = "DBL"
+            w.cboKat.EditValue = "LUX"
+            w.gboSoba.EditValue = sobe.Rows(i)("VM")
+            w.gboUsluga.EditValue = "N1"
+            w.cboDrzava.EditValue = 1
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(w.btnSave)))
+        Next
+        Return ids
+    End Function
+
+    <Fact>
+    Public Sub HotelFrontDeskShowsTheRoomsOfThePropertyWithTheirStaysAndWarnsWithoutAProperty()
+        Using f = Glavna()
+            ' Before a property is made the front desk: the warning, and no window.
+            gHotel_ObjekatID = ""
+            Assert.Equal(1, ZatvoriPoruke(Sub() Assert.Throws(Of InvalidOperationException)(Sub() OtvoriStavku(Of FrontDeskForm)(f, f.rpHOTEL, f.hotFrontDesk))))
+            Assert.Empty(f.MdiChildren.OfType(Of FrontDeskForm)())
+            Hotel(f)
+            TipoviKategorije(f)
+            SobeHotela(f)
+            Dim ids = Boravci(f, {"G1", "G2"})
+            Dim fd As FrontDeskForm = Nothing
+            ' The command shares its caption with its group (the page's menu holds the group as a submenu of that text).
+            Assert.Equal(0, ZatvoriPoruke(Sub() fd = OtvoriStavku(Of FrontDeskForm)(f, f.rpHOTEL, f.hotFrontDesk)))
+            Dim sobe = CType(fd.PosjeteStorage.Resources.DataSource, DataTable).Rows.Cast(Of DataRow)().ToList()
+            Assert.Equal({"101", "102"}, sobe.Select(Function(r) CStr(r("MyCaption"))))
+            Assert.All(sobe, Sub(r) Assert.False(IsDBNull(r("MySlika"))))
+            Dim rez = CType(fd.PosjeteStorage.Appointments.DataSource, DataTable).Rows.Cast(Of DataRow)().ToList()
+            Assert.Equal({"Ana Anic", "Marko Maric"}, rez.Select(Function(r) CStr(r("MySubject"))).OrderBy(Function(x) x))
+            Assert.Equal(ids.Select(Function(x) x.ToString()).OrderBy(Function(x) x), rez.Select(Function(r) CStr(r("MyStavkaID"))).OrderBy(Function(x) x))
+            Dim ana = rez.Single(Function(r) CStr(r("MySubject")) = "Ana Anic")
+            Assert.Equal(sobe(0)("MyId"), ana("MyResourceId"))
+            Assert.Equal(Today, CDate(ana("MyStart")).Date)
+            ' The rooms' type|category list: all, and the one the rooms have.
+            Assert.Equal({"0", "DBL|LUX"}, CType(fd.cboTipKat.Properties.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("VM"))))
+            fd.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub HotelExtrasAndCashDeskPostToTheStaysWhoseBalanceFolioAndJournalShowThem()
+        Using f = Glavna()
+            Hotel(f)
+            TipoviKategorije(f)
+            SobeHotela(f)
+            Dim ids = Boravci(f, {"G1", "G2"})
+            ' Extras (minibar, kind 2): two drinks on Ana's stay, one on Marko's; once without a stay.
+            Dim x As ExtraSingle = Otvori(Of ExtraSingle)(f, f.rpHOTEL, f.hotExtraPrint)
+            Assert.Equal(2S, CShort(x.cboVrstaUnosa.EditValue))
+            Dim unesi = Sub(e As ExtraSingle, boravak As Integer, usluga As String, kol As Integer)
+                            e.txtBoravak.Text = If(boravak = 0, "", boravak.ToString())
+                            Napusti(e.txtBoravak)
+                            e.txtUsluga.Text = usluga
+                            e.seKol.EditValue = kol
+                            Napusti(e.txtUsluga)
+                        End Sub
+            Assert.Equal(0, ZatvoriPoruke(Sub() unesi(x, ids(0), "M1", 2)))
+            Assert.Equal(7D, CDec(x.ceDuguje.EditValue))
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(x.btnSnimiNastavi)))
+            Assert.Equal(0, ZatvoriPoruke(Sub() unesi(x, ids(1), "M1", 1)))
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(x.btnSnimiNastavi)))
+            Assert.Equal(0, ZatvoriPoruke(Sub() unesi(x, 0, "M1", 1)))
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(x.btnSnimiNastavi)))
+            x.Close()
+            ' Cash desk (kind 3): Ana pays 5 in cash.
+            Dim b As ExtraSingle = Otvori(Of ExtraSingle)(f, f.rpHOTEL, f.hotBlagajna)
+            Assert.Equal(3S, CShort(b.cboVrstaUnosa.EditValue))
+            Assert.Equal(0, ZatvoriPoruke(Sub() unesi(b, ids(0), "M1", 1)))
+            b.cePotrazuje.EditValue = 5D
+            b.gboNacinPlacanja.EditValue = 1
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(b.btnSnimi)))
+            ' The journal of today: the three lines with their guests.
+            Dim z = Otvori(Of HotelZurnalForm)(f, f.rpHOTEL, f.hotZurnal)
+            Dim linije = Redovi(CType(z.GControl.MainView, DevExpress.XtraGrid.Views.Grid.GridView))
+            Assert.Equal(3, linije.Count)
+            Assert.Equal({"Ana Anic", "Ana Anic", "Marko Maric"}, linije.Select(Function(r) CStr(r("POSS_OSOBAIME"))).OrderBy(Function(n) n))
+            Assert.Equal(5D, linije.Sum(Function(r) CDec(r("Z_POTRAZUJE"))))
+            z.Close()
+            ' Ana's balance in her stay: 7 for the drinks less 5 paid.
+            Dim v As New PosjeteSingleWin With {.MdiParent = f, .MyVrstaPoziva = PosjetaVrstaPoziva.View, .MyID = ids(0)}
+            Assert.Equal(0, ZatvoriPoruke(Sub() v.Show()))
+            Klik(v.btnSaldo)
+            Assert.Equal(2D, CDec(v.txtInfo.Text))
+            v.Close()
+            ' The folio: the stays' guests; Ana's bill ends with the balance.
+            Dim fo = Otvori(Of FolioForm)(f, f.rpHOTEL, f.hotFolio)
+            Dim gosti = Redovi(fo.GView)
+            Assert.Equal({"G1", "G2"}, gosti.Select(Function(r) CStr(r("KONTO"))))
+            fo.GView.FocusedRowHandle = 1
+            fo.GView.FocusedRowHandle = 0
+            Assert.EndsWith("2.00", fo.txtFolio.Text)
+            fo.Close()
+        End Using
+    End Sub
+
+    Public Sub Sonda()
+        Using f = Glavna()
+            Hotel(f)
+            TipoviKategorije(f)
+            SobeHotela(f)
+            Dim log As New List(Of String)
+            log.Add("obj=" & gHotel_ObjekatID & " skl=" & gHotel_SkladisteID & " mini=" & gHotel_SkladisteMiniID)
+            Try
+                Dim fd As New FrontDeskForm
+                log.Add("ctor ok")
+                fd.MdiParent = f
+                Dim pp = Poruke(Sub() GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(fd, New Object() {EventArgs.Empty}))
+                log.Add("show ok " & fd.IsDisposed & " " & fd.Visible & " " & String.Join(" ### ", pp))
+                File.WriteAllLines("/tmp/hotprobe/sonda.txt", log)
+            Catch ex As Exception
+                log.Add("FD EX " & ex.ToString())
+            End Try
+            File.WriteAllLines("/tmp/hotprobe/sonda.txt", log)
+            Return
+            For Each k In {f.hotFrontDesk, f.hotResources, f.hotExtraPrint, f.hotBlagajna, f.hotZurnal, f.hotKreiranjeFakture, f.hotFakture, f.hotExOffice, f.hotGuestHistory, f.hotFolio, f.hotNepotvrdjeno, f.hotPospremanje, f.hotMaintenance, f.hotPoruke, f.hotStatistika, f.HOT_Nacionalost, f.hotRates, f.hotComplex, f.hotPovratNaloga}
+                Dim prije = f.MdiChildren.Length
+                Dim p As List(Of String) = Nothing
+                Try
+                    p = Poruke(Sub() KlikniMeni(f, f.rpHOTEL, k))
+                    Sacekaj(5)
+                    log.Add(k.Caption & ": children " & prije & "->" & f.MdiChildren.Length & " " & String.Join(",", f.MdiChildren.Select(Function(x) x.GetType().Name)) & " msgs=" & String.Join(" ### ", p))
+                Catch ex As Exception
+                    log.Add(k.Caption & ": EX " & ex.ToString())
+                End Try
+                For Each c In f.MdiChildren
+                    Try
+                        Poruke(Sub() c.Close())
+                    Catch ex As Exception
+                    End Try
+                Next
+                File.WriteAllLines("/tmp/hotprobe/sonda.txt", log)
+            Next
+        End Using
+    End Sub
+
+End Class
