@@ -3,14 +3,16 @@
 ' save, family "Zurnal"): the front desk's rooms and stays (FrontDesk_PopulateSC) and its type|category list, the
 ' journal's save, lines and list (Zurnal_Snimi / Zurnal_Load / Zurnal_PopulateGrid), a partner's balance
 ' (Posjete_getSaldo: its stays' journal debit less credit), the folio's guests and bill (Folio_PopulateGCGosti /
-' Folio_PopulateFolio) and the cash desk's ways of payment (Blagajna_PopulateRepositoryNacinPlacanja).
+' Folio_PopulateFolio), the invoices made of the journal (Fakture_PopulateGridSource: what is left to invoice;
+' Fakture_GetSaldo: a buyer's balance; Fakture_NovaFaktura: the invoice, kept as the goods documents of Roba.vb) and the
+' cash desk's ways of payment (Blagajna_PopulateRepositoryNacinPlacanja).
 Imports System.Reflection
 
 Partial Public Class Store
 
     ''' <summary>The answer of one of the hotel's computed operations, or Nothing for any other operation.</summary>
     Private Function HotelObracun(firma As String, op As Operacija, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
-        If Not {"FrontDesk_PopulateSC", "FrontDesk_PopulateTipKat", "Zurnal_Snimi", "Zurnal_Load", "Zurnal_PopulateGrid", "Posjete_getSaldo", "Folio_PopulateGCGosti", "Folio_PopulateFolio", "Blagajna_PopulateRepositoryNacinPlacanja"}.Contains(op.Name) Then Return Nothing
+        If Not {"FrontDesk_PopulateSC", "FrontDesk_PopulateTipKat", "Zurnal_Snimi", "Zurnal_Load", "Zurnal_PopulateGrid", "Posjete_getSaldo", "Folio_PopulateGCGosti", "Folio_PopulateFolio", "Blagajna_PopulateRepositoryNacinPlacanja", "Fakture_PopulateGridSource", "Fakture_GetSaldo", "Fakture_NovaFaktura"}.Contains(op.Name) Then Return Nothing
         Dim redovi = Function(porodica As String) As List(Of DataRow)
                          Dim ds = Kept(firma, porodica, False)
                          Return If(ds Is Nothing OrElse ds.Tables.Count = 0, New List(Of DataRow), ds.Tables(0).Rows.Cast(Of DataRow)().ToList())
@@ -92,7 +94,7 @@ Partial Public Class Store
                     t.Rows.Add(red)
                     izlaz("") = CInt(red("Z_ID"))
                     Return izlaz
-                Case "Zurnal_Load", "Zurnal_PopulateGrid"
+                Case "Zurnal_Load", "Zurnal_PopulateGrid", "Fakture_PopulateGridSource"
                     ' The lines with their stay's guest, company and room, the service's name and unit and the way of payment's name:
                     ' one line by id (Zurnal_Load), else the property's of the stay (0 or less: all), kind (-1: all) and period.
                     Dim ds = Kept(firma, "Zurnal", False)
@@ -105,6 +107,9 @@ Partial Public Class Store
                     For Each z In zurnal
                         If op.Name = "Zurnal_Load" Then
                             If s(z("Z_ID")) <> s(vrijednost("Z_ID")) Then Continue For
+                        ElseIf op.Name = "Fakture_PopulateGridSource" Then
+                            ' What is left to invoice: the property's charged lines not yet on an invoice.
+                            If s(z("Z_ObjekatID")) <> s(vrijednost("ObjekatID")) OrElse broj(z("Z_DUGUJE")) = 0 OrElse (z.Table.Columns.Contains("Z_FAKTURA_ID") AndAlso broj(z("Z_FAKTURA_ID")) <> 0) Then Continue For
                         Else
                             Dim datum = CDate(z("Z_DATUM")).Date
                             If s(z("Z_ObjekatID")) <> s(vrijednost("ObjekatID")) OrElse (posjetaId > 0 AndAlso CInt(z("Z_POSS_ID")) <> posjetaId) OrElse (vrsta <> -1 AndAlso CInt(z("Z_SOURCE")) <> vrsta) OrElse
@@ -129,6 +134,35 @@ Partial Public Class Store
                         t.Rows.Add(red)
                     Next
                     odgovor.Tables.Add(t)
+                Case "Fakture_GetSaldo"
+                    ' The buyer's stays: what was charged less what was paid (Kartica), and what was paid at the cash desk (Blagajna).
+                    Dim linije = linijePartnera(s(vrijednost("Kupac")))
+                    izlaz("Kartica") = linije.Sum(Function(z) broj(z("Z_DUGUJE")) - broj(z("Z_POTRAZUJE")))
+                    izlaz("Blagajna") = linije.Sum(Function(z) broj(z("Z_POTRAZUJE")))
+                    izlaz("") = ""
+                    Return izlaz
+                Case "Fakture_NovaFaktura"
+                    ' An invoice of the warehouse and kind sent to the buyer (next number of the warehouse and kind), a line per journal
+                    ' line sent (its service, quantity, price and amount), kept as the goods documents (Roba.vb); the lines are marked invoiced.
+                    Dim ds = Kept(firma, "Robno", True)
+                    Dim zag = RobnaTabela(ds, "tblRMZag"), sta = RobnaTabela(ds, "tblRMSta")
+                    Dim id = NajveciId(ds) + 1
+                    Dim z = zag.NewRow()
+                    z("RMZ_ID") = id : z("RMZ_SKLADISTE") = vrijednost("SkladID") : z("RMZ_VD") = vrijednost("VD") : z("RMZ_PARTNER") = vrijednost("Kupac") : z("RMZ_DATDOK") = Today : z("RMZ_DPO") = vrijednost("DPO")
+                    z("RMZ_DOK") = (zag.Rows.Cast(Of DataRow)().Where(Function(r) s(r("RMZ_SKLADISTE")) = s(vrijednost("SkladID")) AndAlso s(r("RMZ_VD")) = s(vrijednost("VD"))).Count() + 1).ToString("000000")
+                    zag.Rows.Add(z)
+                    Dim jt = Kept(firma, "Zurnal", True).Tables(0)
+                    If Not jt.Columns.Contains("Z_FAKTURA_ID") Then jt.Columns.Add("Z_FAKTURA_ID", GetType(Integer))
+                    For Each l As DataRow In CType(vrijednost("StaDS"), DataSet).Tables(0).Rows
+                        Dim r = sta.NewRow()
+                        r("RMS_ID") = NajveciId(ds) + 1 : r("RMZ_ID") = id : r("RMS_SIFRA") = l("Z_SIFRA") : r("RMS_IZLAZ") = l("Z_KOL") : r("RMS_MPC") = l("Z_CIJENA") : r("RMS_IZLAZMPV") = l("Z_DUGUJE")
+                        sta.Rows.Add(r)
+                        For Each j In jt.Select("Z_ID = " & CInt(l("Z_ID")))
+                            j("Z_FAKTURA_ID") = id
+                        Next
+                    Next
+                    izlaz("") = id
+                    Return izlaz
                 Case "Posjete_getSaldo"
                     ' What the partner owes: its stays' journal debit less their credit.
                     izlaz("") = linijePartnera(s(vrijednost("PartnerID"))).Sum(Function(z) broj(z("Z_DUGUJE")) - broj(z("Z_POTRAZUJE")))

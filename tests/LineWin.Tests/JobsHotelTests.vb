@@ -284,6 +284,55 @@ Public Class JobsHotelTests
         End Using
     End Sub
 
+    ''' <summary>Minibar drinks (extras, kind 2) posted to the stays, one a stay, through the extras window.</summary>
+    Private Shared Sub Pica(ByVal f As MainForm, ByVal boravci As List(Of Integer), ByVal kolicine As Integer())
+        Dim x As ExtraSingle = Otvori(Of ExtraSingle)(f, f.rpHOTEL, f.hotExtraPrint)
+        For i = 0 To boravci.Count - 1
+            x.txtBoravak.Text = boravci(i).ToString()
+            Napusti(x.txtBoravak)
+            x.txtUsluga.Text = "M1"
+            x.seKol.EditValue = kolicine(i)
+            Assert.Equal(0, ZatvoriPoruke(Sub() Napusti(x.txtUsluga)))
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(x.btnSnimiNastavi)))
+        Next
+        x.Close()
+    End Sub
+
+    <Fact>
+    Public Sub HotelInvoiceFromTheStaysChargesTheChosenLinesToTheBuyerAndTheRetailInvoicesListIt()
+        Using f = Glavna()
+            Hotel(f)
+            TipoviKategorije(f)
+            SobeHotela(f)
+            Dim ids = Boravci(f, {"G1", "G2"})
+            Pica(f, ids, {2, 1})
+            Dim h = Otvori(Of HotelFaktureForm)(f, f.rpHOTEL, f.hotKreiranjeFakture)
+            Dim izvor = Redovi(h.GView)
+            Assert.Equal({7D, 3.5D}, izvor.Select(Function(r) CDec(r("Z_DUGUJE"))).OrderByDescending(Function(x) x))
+            ' Without a buyer: the warning, no invoice.
+            Assert.Equal(1, ZatvoriPoruke(Sub() Assert.Equal(0, h.Kreiraj())))
+            h.txtKupac.Text = "G1"
+            Klik(h.btnSaldo)
+            Assert.Equal(String.Format("Kartica: {0:N2}   Blagajna: {1:N2}", 7D, 0D), h.lblSaldo.Text)
+            ' Ana's line invoiced to her: the invoice's number comes in a message, her line leaves the source.
+            h.GView.ClearSelection()
+            h.GView.SelectRow(izvor.FindIndex(Function(r) CDec(r("Z_DUGUJE")) = 7D))
+            Dim broj = 0
+            Assert.Equal(1, ZatvoriPoruke(Sub() broj = h.Kreiraj()))
+            Assert.True(broj > 0)
+            Assert.Equal({3.5D}, Redovi(h.GView).Select(Function(r) CDec(r("Z_DUGUJE"))))
+            h.Close()
+            ' The hotel's retail invoices (its warehouse 10): Ana's invoice.
+            Dim fak As FaktureForm = Nothing
+            ZatvoriPoruke(Sub() fak = Otvori(Of FaktureForm)(f, f.rpHOTEL, f.hotFakture))
+            Assert.Equal(10, fak.HotelSklad)
+            Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1))
+            Assert.Equal("G1", fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_PARTNER))
+            Assert.Equal(broj, CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID)))
+            ZatvoriPoruke(Sub() fak.Close())
+        End Using
+    End Sub
+
     Public Sub Sonda()
         Using f = Glavna()
             Hotel(f)
