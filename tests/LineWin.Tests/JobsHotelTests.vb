@@ -42,6 +42,9 @@ Public Class JobsHotelTests
         ' The guests (partners), the minibar's drink priced in its warehouse (11) and a way of payment.
         File.WriteAllText(Path.Combine(folder, "Partneri.xml"), "<Partneri><tblPartneri><P_SIFRA>G1</P_SIFRA><P_NAZIV>Ana Anic</P_NAZIV></tblPartneri><tblPartneri><P_SIFRA>G2</P_SIFRA><P_NAZIV>Marko Maric</P_NAZIV></tblPartneri></Partneri>")
         File.WriteAllText(Path.Combine(folder, "NaciniPlacanja.xml"), "<NaciniPlacanja><tblNaciniPlacanja><NP_ID>1</NP_ID><NP_NAZIV>Gotovina</NP_NAZIV></tblNaciniPlacanja></NaciniPlacanja>")
+        ' The user's rights on the hotel's warehouses (the invoices' list shows the warehouses the user may use).
+        File.WriteAllText(Path.Combine(folder, "SkladUserRights.xml"), "<SkladUserRights><tblSkladUserRights><SUR_ID>1</SUR_ID><SUR_USERID>" & GetUser.UserID & "</SUR_USERID><SUR_SKLADISTE>10</SUR_SKLADISTE><SUR_VRSTAPRAVA>4</SUR_VRSTAPRAVA></tblSkladUserRights>" &
+                          "<tblSkladUserRights><SUR_ID>2</SUR_ID><SUR_USERID>" & GetUser.UserID & "</SUR_USERID><SUR_SKLADISTE>11</SUR_SKLADISTE><SUR_VRSTAPRAVA>4</SUR_VRSTAPRAVA></tblSkladUserRights></SkladUserRights>")
         File.WriteAllText(Path.Combine(folder, "Drzave.xml"), "<Drzave><tblDrzave><DRZAVA_ID>1</DRZAVA_ID><DR_IME>Bosna i Hercegovina</DR_IME><DR_AKTIVNO>1</DR_AKTIVNO></tblDrzave></Drzave>")
         Return folder
     End Function
