@@ -5,14 +5,16 @@
 ' (Posjete_getSaldo: its stays' journal debit less credit), the folio's guests and bill (Folio_PopulateGCGosti /
 ' Folio_PopulateFolio), the invoices made of the journal (Fakture_PopulateGridSource: what is left to invoice;
 ' Fakture_GetSaldo: a buyer's balance; Fakture_NovaFaktura: the invoice, kept as the goods documents of Roba.vb) and the
-' cash desk's ways of payment (Blagajna_PopulateRepositoryNacinPlacanja).
+' cash desk's ways of payment (Blagajna_PopulateRepositoryNacinPlacanja), the rooms' housekeeping, maintenance and message
+' statuses (Cleaning_Maintenance_Poruke_Nepotvrdjeno_PopulateGrid and its changes, kept in the rooms' rows; "Nepotvrdjeno":
+' the stays not checked in that arrive on the day).
 Imports System.Reflection
 
 Partial Public Class Store
 
     ''' <summary>The answer of one of the hotel's computed operations, or Nothing for any other operation.</summary>
     Private Function HotelObracun(firma As String, op As Operacija, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
-        If Not {"FrontDesk_PopulateSC", "FrontDesk_PopulateTipKat", "Zurnal_Snimi", "Zurnal_Load", "Zurnal_PopulateGrid", "Posjete_getSaldo", "Folio_PopulateGCGosti", "Folio_PopulateFolio", "Blagajna_PopulateRepositoryNacinPlacanja", "Fakture_PopulateGridSource", "Fakture_GetSaldo", "Fakture_NovaFaktura"}.Contains(op.Name) Then Return Nothing
+        If Not {"FrontDesk_PopulateSC", "FrontDesk_PopulateTipKat", "Zurnal_Snimi", "Zurnal_Load", "Zurnal_PopulateGrid", "Posjete_getSaldo", "Folio_PopulateGCGosti", "Folio_PopulateFolio", "Blagajna_PopulateRepositoryNacinPlacanja", "Fakture_PopulateGridSource", "Fakture_GetSaldo", "Fakture_NovaFaktura", "Cleaning_Maintenance_Poruke_Nepotvrdjeno_PopulateGrid", "Cleaning_Maintenance_Poruke_Nepotvdjeno_BrzaPromjenaStatusa", "Cleaning_Maintenance_Poruke_Nepotvdjeno_PromjeniSve"}.Contains(op.Name) Then Return Nothing
         Dim redovi = Function(porodica As String) As List(Of DataRow)
                          Dim ds = Kept(firma, porodica, False)
                          Return If(ds Is Nothing OrElse ds.Tables.Count = 0, New List(Of DataRow), ds.Tables(0).Rows.Cast(Of DataRow)().ToList())
@@ -37,7 +39,38 @@ Partial Public Class Store
                                                                              Dim p = posjeta(z("Z_POSS_ID"))
                                                                              Return p IsNot Nothing AndAlso partner <> "" AndAlso (s(p("POSS_FIRMAID")) = partner OrElse s(p("POSS_OSOBAID")) = partner)
                                                                          End Function).ToList()
+            ' A room's status of housekeeping (Cleaning), maintenance or messages (Poruke), kept in its row.
+            Dim stanje = Function(posiljalac As String) If(posiljalac = "Maintenance", "MTStatus", If(posiljalac = "Poruke", "POStatus", "HCStatus"))
+            For Each k In {"HCStatus", "MTStatus", "POStatus"}.Where(Function(x) sobe.Count > 0 AndAlso Not sobe(0).Table.Columns.Contains(x))
+                sobe(0).Table.Columns.Add(k, GetType(Integer)).DefaultValue = 0
+            Next
+            Dim status = Function(r As DataRow, k As String) CInt(broj(If(r.Table.Columns.Contains(k), r(k), Nothing)))
             Select Case op.Name
+                Case "Cleaning_Maintenance_Poruke_Nepotvrdjeno_PopulateGrid"
+                    Dim posiljalac = s(vrijednost("Posiljalac"))
+                    Dim t = odgovor.Tables.Add("Sobe")
+                    If posiljalac = "Nepotvrdjeno" Then
+                        ' The property's stays not checked in that arrive on the day.
+                        For Each k In {"POSS_ID", "POSS_OSOBAIME", "POSS_SOB_TIP", "POSS_SOB_KAT", "POSS_NAPOMENAREZ"}
+                            t.Columns.Add(k)
+                        Next
+                        For Each p In posjete.Where(Function(x) Not True.Equals(x("POSS_CHECKIN")) AndAlso dan(x, "POSS_ODBOR", "POSS_ODREZ").Date = CDate(vrijednost("Datum")).Date)
+                            t.Rows.Add(p("POSS_ID"), p("POSS_OSOBAIME"), p("POSS_SOB_TIP"), p("POSS_SOB_KAT"), p("POSS_NAPOMENAREZ"))
+                        Next
+                    Else
+                        ' The property's rooms with their status of that kind.
+                        t.Columns.Add("SOB_ID", GetType(Integer)) : t.Columns.Add("SOB_BROJ") : t.Columns.Add("SOB_TIPID") : t.Columns.Add("SOB_KATEGORIJAID") : t.Columns.Add("STATUS", GetType(Integer))
+                        For Each r In sobe.Where(Function(x) s(x("ObjekatID")) = s(vrijednost("ObjekatID"))).OrderBy(Function(x) s(x("Broj")))
+                            t.Rows.Add(r("ID"), r("Broj"), r("Tip"), r("Kat"), status(r, stanje(posiljalac)))
+                        Next
+                    End If
+                Case "Cleaning_Maintenance_Poruke_Nepotvdjeno_BrzaPromjenaStatusa", "Cleaning_Maintenance_Poruke_Nepotvdjeno_PromjeniSve"
+                    ' The new status of the room, or of all the property's rooms.
+                    For Each r In sobe.Where(Function(x) If(op.Name.EndsWith("PromjeniSve"), s(x("ObjekatID")) = s(vrijednost("ObjekatID")), s(x("ID")) = s(vrijednost("SobaID"))))
+                        r(stanje(s(vrijednost(If(op.Name.EndsWith("PromjeniSve"), "myPosiljalac", "Posiljalac"))))) = vrijednost("newStatus")
+                    Next
+                    izlaz("") = ""
+                    Return izlaz
                 Case "FrontDesk_PopulateTipKat"
                     ' The all-rooms row ("0"), then each type|category the property's rooms have.
                     Dim t = odgovor.Tables.Add("TipKat")
@@ -55,7 +88,7 @@ Partial Public Class Store
                     Next
                     sb.Columns.Add("SEMAFOR", GetType(Integer)) : sb.Columns.Add("MySlika", GetType(Byte()))
                     For Each r In sobe.Where(Function(x) s(x("ObjekatID")) = s(vrijednost("ObjekatID")) AndAlso (tip = "%" OrElse s(x("Tip")) = tip) AndAlso (kat = "%" OrElse s(x("Kat")) = kat)).OrderBy(Function(x) s(x("Broj")))
-                        sb.Rows.Add(r("ID"), r("Broj"), r("Tip"), r("Kat"), "0", "0", "0", 1)
+                        sb.Rows.Add(r("ID"), r("Broj"), r("Tip"), r("Kat"), status(r, "HCStatus"), status(r, "MTStatus"), status(r, "POStatus"), 1)
                     Next
                     Dim rez = odgovor.Tables.Add("Rez")
                     For Each k In {"MyStart", "MyEnd"}

@@ -336,6 +336,85 @@ Public Class JobsHotelTests
         End Using
     End Sub
 
+    ''' <summary>Runs the call and answers each message box it opens: yes to a question, else closes it; gives how many.</summary>
+    Private Shared Function Da(ByVal poziv As Action) As Integer
+        Dim broj = 0
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim m = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal)
+                                   If m Is Nothing Then Exit Sub
+                                   broj += 1
+                                   Dim dugme = Dugmad(m).FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes OrElse b.Text.Replace("&", "") = "Yes")
+                                   If dugme Is Nothing Then m.Close() Else dugme.PerformClick()
+                               End Sub
+            t.Start()
+            poziv()
+            t.Stop()
+        End Using
+        Return broj
+    End Function
+
+    Private Shared Iterator Function Dugmad(ByVal c As Control) As IEnumerable(Of Button)
+        For Each d As Control In c.Controls
+            If TypeOf d Is Button Then Yield CType(d, Button)
+            For Each b In Dugmad(d)
+                Yield b
+            Next
+        Next
+    End Function
+
+    <Fact>
+    Public Sub HotelHousekeepingMaintenanceAndMessagesKeepEachTheirRoomStatusAndUnconfirmedListsTheReservations()
+        Using f = Glavna()
+            Hotel(f)
+            TipoviKategorije(f)
+            SobeHotela(f)
+            Dim rez As PosjeteSingleWin = Nothing
+            ZatvoriPoruke(Sub() rez = Otvori(Of PosjeteSingleWin)(f, f.rpHOTEL, f.hotRezervacija))
+            rez.cboTip.EditValue = "DBL"
+            rez.cboKat.EditValue = "LUX"
+            rez.txtNapomenaRez.Text = "Grupa Sajam"
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(rez.btnSave)))
+            Dim statusi = Function(c As CleaningList) Redovi(c.GView).ToDictionary(Function(r) CStr(r("SOB_BROJ")), Function(r) CInt(r("STATUS")))
+            ' Housekeeping: room 101 cleaned (1), then every room of the property set to 2 (asked first: yes).
+            Dim c1 = OtvoriStavku(Of CleaningList)(f, f.rpHOTEL, f.hotPospremanje)
+            Assert.Equal("Cleaning", c1.MyPosiljalac)
+            Assert.Equal({0, 0}, statusi(c1).Values)
+            c1.GView.FocusedRowHandle = Redovi(c1.GView).FindIndex(Function(r) CStr(r("SOB_BROJ")) = "101")
+            c1.seStatus.EditValue = 1
+            Klik(c1.btnPromijeni)
+            Assert.Equal(1, statusi(c1)("101"))
+            Assert.Equal(0, statusi(c1)("102"))
+            c1.seStatus.EditValue = 2
+            Assert.Equal(1, Da(Sub() Klik(c1.btnPromijeniSve)))
+            Assert.Equal({2, 2}, statusi(c1).Values)
+            ' Maintenance and messages: their own status of the same rooms; room 102 out of order (3) in maintenance.
+            Dim c2 = OtvoriStavku(Of CleaningList)(f, f.rpHOTEL, f.hotMaintenance)
+            Assert.Equal("Maintenance", c2.MyPosiljalac)
+            Assert.Equal({0, 0}, statusi(c2).Values)
+            c2.GView.FocusedRowHandle = Redovi(c2.GView).FindIndex(Function(r) CStr(r("SOB_BROJ")) = "102")
+            c2.seStatus.EditValue = 3
+            Klik(c2.btnPromijeni)
+            Assert.Equal(3, statusi(c2)("102"))
+            c2.Close()
+            Dim c3 = OtvoriStavku(Of CleaningList)(f, f.rpHOTEL, f.hotPoruke)
+            Assert.Equal("Poruke", c3.MyPosiljalac)
+            Assert.Equal({0, 0}, statusi(c3).Values)
+            c3.Close()
+            ' Unconfirmed: the reservation that arrives today.
+            Dim c4 = OtvoriStavku(Of CleaningList)(f, f.rpHOTEL, f.hotNepotvrdjeno)
+            Assert.Equal("Grupa Sajam", CStr(Redovi(c4.GView).Single()("POSS_NAPOMENAREZ")))
+            c4.Close()
+            ' The front desk shows the rooms' statuses: 101 cleaned (2), 102 out of order in maintenance (3).
+            Dim fd As FrontDeskForm = Nothing
+            ZatvoriPoruke(Sub() fd = OtvoriStavku(Of FrontDeskForm)(f, f.rpHOTEL, f.hotFrontDesk))
+            Dim sobe = CType(fd.PosjeteStorage.Resources.DataSource, DataTable).Rows.Cast(Of DataRow)().ToDictionary(Function(r) CStr(r("MyCaption")), Function(r) CStr(r("MyHCStatus")) & CStr(r("MyMTStatus")))
+            Assert.Equal("20", sobe("101"))
+            Assert.Equal("23", sobe("102"))
+            fd.Close()
+        End Using
+    End Sub
+
     Public Sub Sonda()
         Using f = Glavna()
             Hotel(f)
