@@ -7,14 +7,14 @@
 ' Fakture_GetSaldo: a buyer's balance; Fakture_NovaFaktura: the invoice, kept as the goods documents of Roba.vb) and the
 ' cash desk's ways of payment (Blagajna_PopulateRepositoryNacinPlacanja), the rooms' housekeeping, maintenance and message
 ' statuses (Cleaning_Maintenance_Poruke_Nepotvrdjeno_PopulateGrid and its changes, kept in the rooms' rows; "Nepotvrdjeno":
-' the stays not checked in that arrive on the day).
+' the stays not checked in that arrive on the day) and the guests' history (Historija_*: a guest's stays).
 Imports System.Reflection
 
 Partial Public Class Store
 
     ''' <summary>The answer of one of the hotel's computed operations, or Nothing for any other operation.</summary>
     Private Function HotelObracun(firma As String, op As Operacija, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
-        If Not {"FrontDesk_PopulateSC", "FrontDesk_PopulateTipKat", "Zurnal_Snimi", "Zurnal_Load", "Zurnal_PopulateGrid", "Posjete_getSaldo", "Folio_PopulateGCGosti", "Folio_PopulateFolio", "Blagajna_PopulateRepositoryNacinPlacanja", "Fakture_PopulateGridSource", "Fakture_GetSaldo", "Fakture_NovaFaktura", "Cleaning_Maintenance_Poruke_Nepotvrdjeno_PopulateGrid", "Cleaning_Maintenance_Poruke_Nepotvdjeno_BrzaPromjenaStatusa", "Cleaning_Maintenance_Poruke_Nepotvdjeno_PromjeniSve"}.Contains(op.Name) Then Return Nothing
+        If Not {"FrontDesk_PopulateSC", "FrontDesk_PopulateTipKat", "Zurnal_Snimi", "Zurnal_Load", "Zurnal_PopulateGrid", "Posjete_getSaldo", "Folio_PopulateGCGosti", "Folio_PopulateFolio", "Blagajna_PopulateRepositoryNacinPlacanja", "Fakture_PopulateGridSource", "Fakture_GetSaldo", "Fakture_NovaFaktura", "Cleaning_Maintenance_Poruke_Nepotvrdjeno_PopulateGrid", "Cleaning_Maintenance_Poruke_Nepotvdjeno_BrzaPromjenaStatusa", "Cleaning_Maintenance_Poruke_Nepotvdjeno_PromjeniSve", "Historija_PopulateGCGosti", "Historija_PopulateCGHistory"}.Contains(op.Name) Then Return Nothing
         Dim redovi = Function(porodica As String) As List(Of DataRow)
                          Dim ds = Kept(firma, porodica, False)
                          Return If(ds Is Nothing OrElse ds.Tables.Count = 0, New List(Of DataRow), ds.Tables(0).Rows.Cast(Of DataRow)().ToList())
@@ -71,6 +71,25 @@ Partial Public Class Store
                     Next
                     izlaz("") = ""
                     Return izlaz
+                Case "Historija_PopulateGCGosti"
+                    ' The guests (partners) of the stays.
+                    Dim t = odgovor.Tables.Add("Gosti")
+                    t.Columns.Add("P_SIFRA") : t.Columns.Add("P_NAZIV")
+                    For Each k In redovi("Posjete").Select(Function(p) s(p("POSS_OSOBAID"))).Where(Function(x) x <> "").Distinct().OrderBy(Function(x) x)
+                        t.Rows.Add(k, redovi("Partneri").Where(Function(x) s(x("P_SIFRA")) = k).Select(Function(x) s(x("P_NAZIV"))).FirstOrDefault())
+                    Next
+                Case "Historija_PopulateCGHistory"
+                    ' The guest's stays in the property: days, room, service and price.
+                    Dim t = odgovor.Tables.Add("Historija")
+                    t.Columns.Add("POSS_ID", GetType(Integer)) : t.Columns.Add("POSS_ODBOR", GetType(Date)) : t.Columns.Add("POSS_DOBOR", GetType(Date))
+                    For Each k In {"SOB_BROJ", "SOB_TIPID", "SOB_KATEGORIJAID", "ART_SIFRA", "ART_NAZIV"}
+                        t.Columns.Add(k)
+                    Next
+                    t.Columns.Add("POSS_CIJENA", GetType(Decimal))
+                    For Each p In posjete.Where(Function(x) s(x("POSS_OSOBAID")) = s(vrijednost("PartnerID")) AndAlso s(vrijednost("PartnerID")) <> "")
+                        t.Rows.Add(p("POSS_ID"), dan(p, "POSS_ODBOR", "POSS_ODREZ"), dan(p, "POSS_DOBOR", "POSS_DOREZ"), sobe.Where(Function(x) s(x("ID")) = s(p("POSS_SOB_ID"))).Select(Function(x) s(x("Broj"))).FirstOrDefault(),
+                                   p("POSS_SOB_TIP"), p("POSS_SOB_KAT"), p("POSS_ARTIKAL"), redovi("Artikli").Where(Function(x) s(x("ART_SIFRA")) = s(p("POSS_ARTIKAL"))).Select(Function(x) s(x("ART_NAZIV"))).FirstOrDefault(), p("POSS_CIJENA"))
+                    Next
                 Case "FrontDesk_PopulateTipKat"
                     ' The all-rooms row ("0"), then each type|category the property's rooms have.
                     Dim t = odgovor.Tables.Add("TipKat")

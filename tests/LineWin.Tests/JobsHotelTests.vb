@@ -415,6 +415,26 @@ Public Class JobsHotelTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub HotelGuestHistoryListsTheGuestsOfTheStaysAndEachGuestsStays()
+        Using f = Glavna()
+            Hotel(f)
+            TipoviKategorije(f)
+            SobeHotela(f)
+            Dim ids = Boravci(f, {"G1", "G2"})
+            ids.AddRange(Boravci(f, {"G1"}))
+            Dim g = Otvori(Of GuestHistoryForm)(f, f.rpHOTEL, f.hotGuestHistory)
+            Assert.Equal({"G1", "G2"}, Redovi(g.GridView1).Select(Function(r) CStr(r("P_SIFRA"))))
+            Assert.Equal("Ana Anic", CStr(Redovi(g.GridView1)(0)("P_NAZIV")))
+            g.GridView1.FocusedRowHandle = 1
+            Dim marko = Redovi(g.GView).Single()
+            Assert.Equal({CStr(ids(1)), "102", "N1", "Nocenje"}, {CStr(marko("POSS_ID")), CStr(marko("SOB_BROJ")), CStr(marko("ART_SIFRA")), CStr(marko("ART_NAZIV"))})
+            g.GridView1.FocusedRowHandle = 0
+            Assert.Equal({ids(0), ids(2)}, Redovi(g.GView).Select(Function(r) CInt(r("POSS_ID"))).OrderBy(Function(x) x))
+            g.Close()
+        End Using
+    End Sub
+
     Public Sub Sonda()
         Using f = Glavna()
             Hotel(f)
