@@ -7,14 +7,15 @@
 ' Fakture_GetSaldo: a buyer's balance; Fakture_NovaFaktura: the invoice, kept as the goods documents of Roba.vb) and the
 ' cash desk's ways of payment (Blagajna_PopulateRepositoryNacinPlacanja), the rooms' housekeeping, maintenance and message
 ' statuses (Cleaning_Maintenance_Poruke_Nepotvrdjeno_PopulateGrid and its changes, kept in the rooms' rows; "Nepotvrdjeno":
-' the stays not checked in that arrive on the day) and the guests' history (Historija_*: a guest's stays).
+' the stays not checked in that arrive on the day), the guests' history (Historija_*: a guest's stays) and the rates (Rates_*:
+' a room type and category's services in the hotel's warehouse, family "Rates").
 Imports System.Reflection
 
 Partial Public Class Store
 
     ''' <summary>The answer of one of the hotel's computed operations, or Nothing for any other operation.</summary>
     Private Function HotelObracun(firma As String, op As Operacija, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
-        If Not {"FrontDesk_PopulateSC", "FrontDesk_PopulateTipKat", "Zurnal_Snimi", "Zurnal_Load", "Zurnal_PopulateGrid", "Posjete_getSaldo", "Folio_PopulateGCGosti", "Folio_PopulateFolio", "Blagajna_PopulateRepositoryNacinPlacanja", "Fakture_PopulateGridSource", "Fakture_GetSaldo", "Fakture_NovaFaktura", "Cleaning_Maintenance_Poruke_Nepotvrdjeno_PopulateGrid", "Cleaning_Maintenance_Poruke_Nepotvdjeno_BrzaPromjenaStatusa", "Cleaning_Maintenance_Poruke_Nepotvdjeno_PromjeniSve", "Historija_PopulateGCGosti", "Historija_PopulateCGHistory"}.Contains(op.Name) Then Return Nothing
+        If Not {"FrontDesk_PopulateSC", "FrontDesk_PopulateTipKat", "Zurnal_Snimi", "Zurnal_Load", "Zurnal_PopulateGrid", "Posjete_getSaldo", "Folio_PopulateGCGosti", "Folio_PopulateFolio", "Blagajna_PopulateRepositoryNacinPlacanja", "Fakture_PopulateGridSource", "Fakture_GetSaldo", "Fakture_NovaFaktura", "Cleaning_Maintenance_Poruke_Nepotvrdjeno_PopulateGrid", "Cleaning_Maintenance_Poruke_Nepotvdjeno_BrzaPromjenaStatusa", "Cleaning_Maintenance_Poruke_Nepotvdjeno_PromjeniSve", "Historija_PopulateGCGosti", "Historija_PopulateCGHistory", "Rates_PopulateGridTipKat", "Rates_PopulateCBOUsluge", "Rates_PopulateGrid", "Rates_Snimi", "Rates_LoadFields", "Rates_Brisi"}.Contains(op.Name) Then Return Nothing
         Dim redovi = Function(porodica As String) As List(Of DataRow)
                          Dim ds = Kept(firma, porodica, False)
                          Return If(ds Is Nothing OrElse ds.Tables.Count = 0, New List(Of DataRow), ds.Tables(0).Rows.Cast(Of DataRow)().ToList())
@@ -90,6 +91,53 @@ Partial Public Class Store
                         t.Rows.Add(p("POSS_ID"), dan(p, "POSS_ODBOR", "POSS_ODREZ"), dan(p, "POSS_DOBOR", "POSS_DOREZ"), sobe.Where(Function(x) s(x("ID")) = s(p("POSS_SOB_ID"))).Select(Function(x) s(x("Broj"))).FirstOrDefault(),
                                    p("POSS_SOB_TIP"), p("POSS_SOB_KAT"), p("POSS_ARTIKAL"), redovi("Artikli").Where(Function(x) s(x("ART_SIFRA")) = s(p("POSS_ARTIKAL"))).Select(Function(x) s(x("ART_NAZIV"))).FirstOrDefault(), p("POSS_CIJENA"))
                     Next
+                Case "Rates_PopulateGridTipKat"
+                    ' The rooms' type and category pairs.
+                    Dim t = odgovor.Tables.Add("TipKat")
+                    t.Columns.Add("SOB_TIPID") : t.Columns.Add("SOB_KATEGORIJAID")
+                    For Each k In sobe.Select(Function(r) Tuple.Create(s(r("Tip")), s(r("Kat")))).Distinct().OrderBy(Function(x) x.Item1 & "|" & x.Item2)
+                        t.Rows.Add(k.Item1, k.Item2)
+                    Next
+                Case "Rates_PopulateCBOUsluge", "Rates_PopulateGrid"
+                    ' The articles priced in the warehouse (code, name, retail price); the rates: those kept for the type, category and warehouse, with them.
+                    Dim cijene = redovi("SkladCijene_Stream").Where(Function(c) s(c("SKC_SKLADISTE")) = s(If(vrijednost("SkladID"), vrijednost("Sklad")))).ToList()
+                    Dim cijena = Function(sifra As Object) cijene.Where(Function(c) s(c("SKC_SIFRA")) = s(sifra)).Select(Function(c) c("SKC_CIJENASA")).FirstOrDefault()
+                    Dim naziv = Function(sifra As Object) redovi("Artikli").Where(Function(a) s(a("ART_SIFRA")) = s(sifra)).Select(Function(a) s(a("ART_NAZIV"))).FirstOrDefault()
+                    Dim t = odgovor.Tables.Add(op.Name.Substring(6))
+                    If op.Name = "Rates_PopulateGrid" Then
+                        t.Columns.Add("RAT_ID", GetType(Integer)) : t.Columns.Add("RAT_SIFRA") : t.Columns.Add("ART_NAZIV") : t.Columns.Add("SKC_CIJENASA", GetType(Decimal))
+                        For Each r In redovi("Rates").Where(Function(x) s(x("RAT_TIP")) = s(vrijednost("Tip")) AndAlso s(x("RAT_KAT")) = s(vrijednost("Kat")) AndAlso s(x("RAT_SKLADISTE")) = s(vrijednost("Sklad")))
+                            t.Rows.Add(r("RAT_ID"), r("RAT_SIFRA"), naziv(r("RAT_SIFRA")), If(cijena(r("RAT_SIFRA")), DBNull.Value))
+                        Next
+                    Else
+                        t.Columns.Add("VM") : t.Columns.Add("DM") : t.Columns.Add("ART_SIFRA") : t.Columns.Add("ART_NAZIV") : t.Columns.Add("SKC_CIJENASA", GetType(Decimal))
+                        For Each c In cijene
+                            t.Rows.Add(c("SKC_SIFRA"), naziv(c("SKC_SIFRA")), c("SKC_SIFRA"), naziv(c("SKC_SIFRA")), c("SKC_CIJENASA"))
+                        Next
+                    End If
+                Case "Rates_Snimi", "Rates_LoadFields", "Rates_Brisi"
+                    ' A rate: a type and category's service in the warehouse, kept under its id (a new one under the next id).
+                    Dim ds = Kept(firma, "Rates", True)
+                    If ds.Tables.Count = 0 Then
+                        Dim nova = ds.Tables.Add("tblRates")
+                        nova.Columns.Add("RAT_ID", GetType(Integer)) : nova.Columns.Add("RAT_TIP") : nova.Columns.Add("RAT_KAT") : nova.Columns.Add("RAT_SKLADISTE", GetType(Integer)) : nova.Columns.Add("RAT_SIFRA") : nova.Columns.Add("RAT_AKTIVNO", GetType(Boolean))
+                    End If
+                    Dim t = ds.Tables(0)
+                    Dim red = t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) s(r("RAT_ID")) = s(vrijednost("ID")))
+                    Select Case op.Name
+                        Case "Rates_Snimi"
+                            If red Is Nothing OrElse True.Equals(vrijednost("isNew")) Then red = t.Rows.Add(NajveciId(ds) + 1)
+                            red("RAT_TIP") = vrijednost("Tip") : red("RAT_KAT") = vrijednost("Kat") : red("RAT_SKLADISTE") = vrijednost("SkladID") : red("RAT_SIFRA") = vrijednost("Sifra") : red("RAT_AKTIVNO") = vrijednost("Aktivno")
+                            izlaz("") = CInt(red("RAT_ID"))
+                            Return izlaz
+                        Case "Rates_Brisi"
+                            If red IsNot Nothing Then t.Rows.Remove(red)
+                            izlaz("") = ""
+                            Return izlaz
+                    End Select
+                    Dim k = t.Clone()
+                    If red IsNot Nothing Then k.ImportRow(red)
+                    odgovor.Tables.Add(k)
                 Case "FrontDesk_PopulateTipKat"
                     ' The all-rooms row ("0"), then each type|category the property's rooms have.
                     Dim t = odgovor.Tables.Add("TipKat")

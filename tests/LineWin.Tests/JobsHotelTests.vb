@@ -332,6 +332,10 @@ Public Class JobsHotelTests
             Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1))
             Assert.Equal("G1", fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_PARTNER))
             Assert.Equal(broj, CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID)))
+            ' Its line (the lines load on a worker thread: wait for them before closing).
+            Assert.True(SacekajDok(Function() fak.GVSta.RowCount = 1))
+            Assert.Equal("M1", CStr(fak.GVSta.GetRowCellValue(0, fak.colRMS_SIFRA)))
+            SacekajUcitavanja()
             ZatvoriPoruke(Sub() fak.Close())
         End Using
     End Sub
@@ -432,6 +436,41 @@ Public Class JobsHotelTests
             g.GridView1.FocusedRowHandle = 0
             Assert.Equal({ids(0), ids(2)}, Redovi(g.GView).Select(Function(r) CInt(r("POSS_ID"))).OrderBy(Function(x) x))
             g.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub HotelRatesSaveTheServicesOfARoomTypeAndCategoryAndWarnOfAMissingService()
+        Using f = Glavna()
+            Hotel(f)
+            TipoviKategorije(f)
+            SobeHotela(f)
+            Dim r = Otvori(Of RatesForm)(f, f.rpHOTEL, f.hotRates)
+            Assert.Equal({"DBL|LUX"}, Redovi(r.GridView1).Select(Function(x) CStr(x("SOB_TIPID")) & "|" & CStr(x("SOB_KATEGORIJAID"))))
+            Assert.Equal({"N1", "P1"}, CType(r.cboUsluga.Properties.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(x) CStr(x("VM"))).OrderBy(Function(x) x))
+            For Each usluga In {"N1", "P1"}
+                Klik(r.btnNovi)
+                Assert.Equal("DBL", r.txtTip.Text)
+                r.cboUsluga.EditValue = usluga
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(r.btnPrintaj)))
+            Next
+            Klik(r.btnNovi)
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(r.btnPrintaj)))
+            Klik(r.btnIzlaz)
+            r.Close()
+            ' Reopened: the pair's two rates with their services' names and prices of the hotel's warehouse; one deleted (asked: yes).
+            r = Otvori(Of RatesForm)(f, f.rpHOTEL, f.hotRates)
+            Klik(r.GCTipKat)
+            Dim cijene = Function() Redovi(r.GView).ToDictionary(Function(x) CStr(x("ART_NAZIV")), Function(x) CDec(x("SKC_CIJENASA")))
+            Assert.Equal(80D, cijene()("Nocenje"))
+            Assert.Equal(110D, cijene()("Polupansion"))
+            r.GView.FocusedRowHandle = Redovi(r.GView).FindIndex(Function(x) CStr(x("RAT_SIFRA")) = "P1")
+            Assert.Equal(1, Da(Sub() Klik(r.btnBrisi)))
+            r.Close()
+            r = Otvori(Of RatesForm)(f, f.rpHOTEL, f.hotRates)
+            Klik(r.GCTipKat)
+            Assert.Equal({"Nocenje"}, cijene().Keys)
+            r.Close()
         End Using
     End Sub
 
