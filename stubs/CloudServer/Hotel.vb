@@ -8,14 +8,15 @@
 ' cash desk's ways of payment (Blagajna_PopulateRepositoryNacinPlacanja), the rooms' housekeeping, maintenance and message
 ' statuses (Cleaning_Maintenance_Poruke_Nepotvrdjeno_PopulateGrid and its changes, kept in the rooms' rows; "Nepotvrdjeno":
 ' the stays not checked in that arrive on the day), the guests' history (Historija_*: a guest's stays) and the rates (Rates_*:
-' a room type and category's services in the hotel's warehouse, family "Rates").
+' a room type and category's services in the hotel's warehouse, family "Rates") and the property's statistics (Statistika:
+' each room's stays, nights and charges in the period).
 Imports System.Reflection
 
 Partial Public Class Store
 
     ''' <summary>The answer of one of the hotel's computed operations, or Nothing for any other operation.</summary>
     Private Function HotelObracun(firma As String, op As Operacija, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
-        If Not {"FrontDesk_PopulateSC", "FrontDesk_PopulateTipKat", "Zurnal_Snimi", "Zurnal_Load", "Zurnal_PopulateGrid", "Posjete_getSaldo", "Folio_PopulateGCGosti", "Folio_PopulateFolio", "Blagajna_PopulateRepositoryNacinPlacanja", "Fakture_PopulateGridSource", "Fakture_GetSaldo", "Fakture_NovaFaktura", "Cleaning_Maintenance_Poruke_Nepotvrdjeno_PopulateGrid", "Cleaning_Maintenance_Poruke_Nepotvdjeno_BrzaPromjenaStatusa", "Cleaning_Maintenance_Poruke_Nepotvdjeno_PromjeniSve", "Historija_PopulateGCGosti", "Historija_PopulateCGHistory", "Rates_PopulateGridTipKat", "Rates_PopulateCBOUsluge", "Rates_PopulateGrid", "Rates_Snimi", "Rates_LoadFields", "Rates_Brisi"}.Contains(op.Name) Then Return Nothing
+        If Not {"FrontDesk_PopulateSC", "FrontDesk_PopulateTipKat", "Zurnal_Snimi", "Zurnal_Load", "Zurnal_PopulateGrid", "Posjete_getSaldo", "Folio_PopulateGCGosti", "Folio_PopulateFolio", "Blagajna_PopulateRepositoryNacinPlacanja", "Fakture_PopulateGridSource", "Fakture_GetSaldo", "Fakture_NovaFaktura", "Cleaning_Maintenance_Poruke_Nepotvrdjeno_PopulateGrid", "Cleaning_Maintenance_Poruke_Nepotvdjeno_BrzaPromjenaStatusa", "Cleaning_Maintenance_Poruke_Nepotvdjeno_PromjeniSve", "Historija_PopulateGCGosti", "Historija_PopulateCGHistory", "Rates_PopulateGridTipKat", "Rates_PopulateCBOUsluge", "Rates_PopulateGrid", "Rates_Snimi", "Rates_LoadFields", "Rates_Brisi", "Statistika"}.Contains(op.Name) Then Return Nothing
         Dim redovi = Function(porodica As String) As List(Of DataRow)
                          Dim ds = Kept(firma, porodica, False)
                          Return If(ds Is Nothing OrElse ds.Tables.Count = 0, New List(Of DataRow), ds.Tables(0).Rows.Cast(Of DataRow)().ToList())
@@ -138,6 +139,17 @@ Partial Public Class Store
                     Dim k = t.Clone()
                     If red IsNot Nothing Then k.ImportRow(red)
                     odgovor.Tables.Add(k)
+                Case "Statistika"
+                    ' A row per room of the property: its stays and nights in the period, and what they were charged in it (journal debit).
+                    Dim od = CDate(vrijednost("OdDat")).Date, doDan = CDate(vrijednost("DoDat")).Date.AddDays(1)
+                    Dim t = odgovor.Tables.Add("Statistika")
+                    t.Columns.Add("SOBA") : t.Columns.Add("BORAVAKA", GetType(Integer)) : t.Columns.Add("NOCENJA", GetType(Integer)) : t.Columns.Add("PRIHOD", GetType(Decimal))
+                    For Each r In sobe.Where(Function(x) s(x("ObjekatID")) = s(vrijednost("ObjekatID"))).OrderBy(Function(x) s(x("Broj")))
+                        Dim boravci = posjete.Where(Function(p) s(p("POSS_SOB_ID")) = s(r("ID")) AndAlso dan(p, "POSS_ODBOR", "POSS_ODREZ").Date < doDan AndAlso dan(p, "POSS_DOBOR", "POSS_DOREZ").Date > od).ToList()
+                        Dim noci = boravci.Sum(Function(p) CInt((If(dan(p, "POSS_DOBOR", "POSS_DOREZ").Date < doDan, dan(p, "POSS_DOBOR", "POSS_DOREZ").Date, doDan) - If(dan(p, "POSS_ODBOR", "POSS_ODREZ").Date > od, dan(p, "POSS_ODBOR", "POSS_ODREZ").Date, od)).TotalDays))
+                        Dim prihod = zurnal.Where(Function(z) boravci.Any(Function(p) s(p("POSS_ID")) = s(z("Z_POSS_ID"))) AndAlso CDate(z("Z_DATUM")).Date >= od AndAlso CDate(z("Z_DATUM")).Date < doDan).Sum(Function(z) broj(z("Z_DUGUJE")))
+                        t.Rows.Add(r("Broj"), boravci.Count, noci, prihod)
+                    Next
                 Case "FrontDesk_PopulateTipKat"
                     ' The all-rooms row ("0"), then each type|category the property's rooms have.
                     Dim t = odgovor.Tables.Add("TipKat")

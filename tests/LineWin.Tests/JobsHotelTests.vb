@@ -146,37 +146,6 @@ Public Class JobsHotelTests
         s.Close()
     End Sub
 
-    ''' <summary>Runs the call, closes each modal window it opens and gives the texts those windows showed.</summary>
-    Private Shared Function Poruke(ByVal poziv As Action) As List(Of String)
-        Dim tekstovi As New List(Of String)
-        Using t As New Timer With {.Interval = 100}
-            AddHandler t.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms
-                                       If f.Modal Then
-                                           tekstovi.Add(Tekst(f))
-                                           f.Close()
-                                           Exit For
-                                       End If
-                                   Next
-                               End Sub
-            t.Start()
-            poziv()
-            t.Stop()
-        End Using
-        Return tekstovi
-    End Function
-
-    Private Shared Function Tekst(ByVal c As Control) As String
-        Dim s = c.Text
-        For Each fi In c.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(x) x.FieldType Is GetType(String))
-            s &= " | " & Convert.ToString(fi.GetValue(c))
-        Next
-        For Each d As Control In c.Controls
-            s &= " / " & Tekst(d)
-        Next
-        Return s
-    End Function
-
     ''' <summary>Raises a control's Validating as leaving it does (the screens look a typed code up there).</summary>
     Private Shared Sub Napusti(ByVal c As Control)
         GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {New System.ComponentModel.CancelEventArgs()})
@@ -474,43 +443,28 @@ Public Class JobsHotelTests
         End Using
     End Sub
 
-    Public Sub Sonda()
+    <Fact>
+    Public Sub HotelStatistikaGivesEachRoomsStaysNightsAndChargesOfThePeriod()
         Using f = Glavna()
             Hotel(f)
             TipoviKategorije(f)
             SobeHotela(f)
-            Dim log As New List(Of String)
-            log.Add("obj=" & gHotel_ObjekatID & " skl=" & gHotel_SkladisteID & " mini=" & gHotel_SkladisteMiniID)
-            Try
-                Dim fd As New FrontDeskForm
-                log.Add("ctor ok")
-                fd.MdiParent = f
-                Dim pp = Poruke(Sub() GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(fd, New Object() {EventArgs.Empty}))
-                log.Add("show ok " & fd.IsDisposed & " " & fd.Visible & " " & String.Join(" ### ", pp))
-                File.WriteAllLines("/tmp/hotprobe/sonda.txt", log)
-            Catch ex As Exception
-                log.Add("FD EX " & ex.ToString())
-            End Try
-            File.WriteAllLines("/tmp/hotprobe/sonda.txt", log)
-            Return
-            For Each k In {f.hotFrontDesk, f.hotResources, f.hotExtraPrint, f.hotBlagajna, f.hotZurnal, f.hotKreiranjeFakture, f.hotFakture, f.hotExOffice, f.hotGuestHistory, f.hotFolio, f.hotNepotvrdjeno, f.hotPospremanje, f.hotMaintenance, f.hotPoruke, f.hotStatistika, f.HOT_Nacionalost, f.hotRates, f.hotComplex, f.hotPovratNaloga}
-                Dim prije = f.MdiChildren.Length
-                Dim p As List(Of String) = Nothing
-                Try
-                    p = Poruke(Sub() KlikniMeni(f, f.rpHOTEL, k))
-                    Sacekaj(5)
-                    log.Add(k.Caption & ": children " & prije & "->" & f.MdiChildren.Length & " " & String.Join(",", f.MdiChildren.Select(Function(x) x.GetType().Name)) & " msgs=" & String.Join(" ### ", p))
-                Catch ex As Exception
-                    log.Add(k.Caption & ": EX " & ex.ToString())
-                End Try
-                For Each c In f.MdiChildren
-                    Try
-                        Poruke(Sub() c.Close())
-                    Catch ex As Exception
-                    End Try
-                Next
-                File.WriteAllLines("/tmp/hotprobe/sonda.txt", log)
-            Next
+            Dim ids = Boravci(f, {"G1", "G2"})
+            Pica(f, ids, {2, 1})
+            Dim st = Otvori(Of HotelStatistikaForm)(f, f.rpHOTEL, f.hotStatistika)
+            ' Today to tomorrow: each stay's one night; the drinks charged today.
+            st.deOdDatum.EditValue = Today
+            st.deDoDatum.EditValue = Today.AddDays(1)
+            Klik(st.btnPrikazi)
+            Dim sobe = Redovi(st.GView).ToDictionary(Function(r) CStr(r("SOBA")))
+            Assert.Equal({1, 1, 7}, {CInt(sobe("101")("BORAVAKA")), CInt(sobe("101")("NOCENJA")), CInt(CDec(sobe("101")("PRIHOD")))})
+            Assert.Equal(3.5D, CDec(sobe("102")("PRIHOD")))
+            ' A period before the stays: nothing.
+            st.deOdDatum.EditValue = Today.AddDays(-10)
+            st.deDoDatum.EditValue = Today.AddDays(-5)
+            Klik(st.btnPrikazi)
+            Assert.All(Redovi(st.GView), Sub(r) Assert.Equal(0, CInt(r("NOCENJA"))))
+            st.Close()
         End Using
     End Sub
 
