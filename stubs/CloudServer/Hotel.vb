@@ -9,14 +9,14 @@
 ' statuses (Cleaning_Maintenance_Poruke_Nepotvrdjeno_PopulateGrid and its changes, kept in the rooms' rows; "Nepotvrdjeno":
 ' the stays not checked in that arrive on the day), the guests' history (Historija_*: a guest's stays) and the rates (Rates_*:
 ' a room type and category's services in the hotel's warehouse, family "Rates") and the property's statistics (Statistika:
-' each room's stays, nights and charges in the period).
+' each room's stays, nights and charges in the period; Resources_PopulatePG_Po_Sobama: the rooms' free days).
 Imports System.Reflection
 
 Partial Public Class Store
 
     ''' <summary>The answer of one of the hotel's computed operations, or Nothing for any other operation.</summary>
     Private Function HotelObracun(firma As String, op As Operacija, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
-        If Not {"FrontDesk_PopulateSC", "FrontDesk_PopulateTipKat", "Zurnal_Snimi", "Zurnal_Load", "Zurnal_PopulateGrid", "Posjete_getSaldo", "Folio_PopulateGCGosti", "Folio_PopulateFolio", "Blagajna_PopulateRepositoryNacinPlacanja", "Fakture_PopulateGridSource", "Fakture_GetSaldo", "Fakture_NovaFaktura", "Cleaning_Maintenance_Poruke_Nepotvrdjeno_PopulateGrid", "Cleaning_Maintenance_Poruke_Nepotvdjeno_BrzaPromjenaStatusa", "Cleaning_Maintenance_Poruke_Nepotvdjeno_PromjeniSve", "Historija_PopulateGCGosti", "Historija_PopulateCGHistory", "Rates_PopulateGridTipKat", "Rates_PopulateCBOUsluge", "Rates_PopulateGrid", "Rates_Snimi", "Rates_LoadFields", "Rates_Brisi", "Statistika"}.Contains(op.Name) Then Return Nothing
+        If Not {"FrontDesk_PopulateSC", "FrontDesk_PopulateTipKat", "Zurnal_Snimi", "Zurnal_Load", "Zurnal_PopulateGrid", "Posjete_getSaldo", "Folio_PopulateGCGosti", "Folio_PopulateFolio", "Blagajna_PopulateRepositoryNacinPlacanja", "Fakture_PopulateGridSource", "Fakture_GetSaldo", "Fakture_NovaFaktura", "Cleaning_Maintenance_Poruke_Nepotvrdjeno_PopulateGrid", "Cleaning_Maintenance_Poruke_Nepotvdjeno_BrzaPromjenaStatusa", "Cleaning_Maintenance_Poruke_Nepotvdjeno_PromjeniSve", "Historija_PopulateGCGosti", "Historija_PopulateCGHistory", "Rates_PopulateGridTipKat", "Rates_PopulateCBOUsluge", "Rates_PopulateGrid", "Rates_Snimi", "Rates_LoadFields", "Rates_Brisi", "Statistika", "Resources_PopulatePG_Po_Sobama"}.Contains(op.Name) Then Return Nothing
         Dim redovi = Function(porodica As String) As List(Of DataRow)
                          Dim ds = Kept(firma, porodica, False)
                          Return If(ds Is Nothing OrElse ds.Tables.Count = 0, New List(Of DataRow), ds.Tables(0).Rows.Cast(Of DataRow)().ToList())
@@ -149,6 +149,25 @@ Partial Public Class Store
                         Dim noci = boravci.Sum(Function(p) CInt((If(dan(p, "POSS_DOBOR", "POSS_DOREZ").Date < doDan, dan(p, "POSS_DOBOR", "POSS_DOREZ").Date, doDan) - If(dan(p, "POSS_ODBOR", "POSS_ODREZ").Date > od, dan(p, "POSS_ODBOR", "POSS_ODREZ").Date, od)).TotalDays))
                         Dim prihod = zurnal.Where(Function(z) boravci.Any(Function(p) s(p("POSS_ID")) = s(z("Z_POSS_ID"))) AndAlso CDate(z("Z_DATUM")).Date >= od AndAlso CDate(z("Z_DATUM")).Date < doDan).Sum(Function(z) broj(z("Z_DUGUJE")))
                         t.Rows.Add(r("Broj"), boravci.Count, noci, prihod)
+                    Next
+                Case "Resources_PopulatePG_Po_Sobama"
+                    ' What is free: a row (Brojac 1) per room of the property (of the type and category, when named) and day of the period that no stay covers.
+                    Dim t = odgovor.Tables.Add("Resursi")
+                    For Each k In {"ID", "Broj", "Tip", "Kategorija", "MjesecOpisno", "DanOpisno"}
+                        t.Columns.Add(k)
+                    Next
+                    t.Columns.Add("Datum", GetType(Date)) : t.Columns.Add("Godina", GetType(Integer)) : t.Columns.Add("DanBroj", GetType(Integer))
+                    t.Columns.Add("HC", GetType(Integer)) : t.Columns.Add("MT", GetType(Integer)) : t.Columns.Add("Brojac", GetType(Integer))
+                    Dim tip = s(vrijednost("MyTip")), kat = s(vrijednost("MyKat"))
+                    For Each r In sobe.Where(Function(x) s(x("ObjekatID")) = s(vrijednost("ObjekatID")) AndAlso ({"", "%"}.Contains(tip) OrElse s(x("Tip")) = tip) AndAlso ({"", "%"}.Contains(kat) OrElse s(x("Kat")) = kat)).OrderBy(Function(x) s(x("Broj")))
+                        Dim d = CDate(vrijednost("OdDat")).Date
+                        While d <= CDate(vrijednost("DoDat")).Date
+                            Dim dd = d
+                            If Not posjete.Any(Function(p) s(p("POSS_SOB_ID")) = s(r("ID")) AndAlso dan(p, "POSS_ODBOR", "POSS_ODREZ").Date <= dd AndAlso dan(p, "POSS_DOBOR", "POSS_DOREZ").Date > dd) Then
+                                t.Rows.Add(r("ID"), r("Broj"), r("Tip"), r("Kat"), d.ToString("MMMM"), d.ToString("ddd"), d, d.Year, d.Day, status(r, "HCStatus"), status(r, "MTStatus"), 1)
+                            End If
+                            d = d.AddDays(1)
+                        End While
                     Next
                 Case "FrontDesk_PopulateTipKat"
                     ' The all-rooms row ("0"), then each type|category the property's rooms have.

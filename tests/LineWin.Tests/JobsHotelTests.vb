@@ -468,4 +468,25 @@ Public Class JobsHotelTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub HotelResourcesShowTheFreeDaysOfEachRoomAroundTheStays()
+        Using f = Glavna()
+            Hotel(f)
+            TipoviKategorije(f)
+            SobeHotela(f)
+            ' Ana in room 101 from today to tomorrow.
+            Boravci(f, {"G1"})
+            Dim r = Otvori(Of ResourcesForm)(f, f.rpHOTEL, f.hotResources)
+            Assert.Equal("FrontDesk", r.myPosiljalac)
+            Dim dani = CType(r.PG.DataSource, DataTable).Rows.Cast(Of DataRow)().ToList()
+            Dim soba = Function(broj As String) dani.Where(Function(x) CStr(x("Broj")) = broj).Select(Function(x) CDate(x("Datum")).Date).ToList()
+            ' Two days back to twelve ahead: room 102 free each day, room 101 all but today.
+            Assert.Equal(15, soba("102").Count)
+            Assert.Equal(14, soba("101").Count)
+            Assert.DoesNotContain(Today, soba("101"))
+            Assert.Contains(Today.AddDays(1), soba("101"))
+            r.Close()
+        End Using
+    End Sub
+
 End Class
