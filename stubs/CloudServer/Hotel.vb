@@ -9,14 +9,15 @@
 ' statuses (Cleaning_Maintenance_Poruke_Nepotvrdjeno_PopulateGrid and its changes, kept in the rooms' rows; "Nepotvrdjeno":
 ' the stays not checked in that arrive on the day), the guests' history (Historija_*: a guest's stays) and the rates (Rates_*:
 ' a room type and category's services in the hotel's warehouse, family "Rates") and the property's statistics (Statistika:
-' each room's stays, nights and charges in the period; Resources_PopulatePG_Po_Sobama: the rooms' free days).
+' each room's stays, nights and charges in the period; Resources_PopulatePG_Po_Sobama: the rooms' free days) and the
+' packages (Complexi_*: a service's parts, family "Complexi").
 Imports System.Reflection
 
 Partial Public Class Store
 
     ''' <summary>The answer of one of the hotel's computed operations, or Nothing for any other operation.</summary>
     Private Function HotelObracun(firma As String, op As Operacija, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
-        If Not {"FrontDesk_PopulateSC", "FrontDesk_PopulateTipKat", "Zurnal_Snimi", "Zurnal_Load", "Zurnal_PopulateGrid", "Posjete_getSaldo", "Folio_PopulateGCGosti", "Folio_PopulateFolio", "Blagajna_PopulateRepositoryNacinPlacanja", "Fakture_PopulateGridSource", "Fakture_GetSaldo", "Fakture_NovaFaktura", "Cleaning_Maintenance_Poruke_Nepotvrdjeno_PopulateGrid", "Cleaning_Maintenance_Poruke_Nepotvdjeno_BrzaPromjenaStatusa", "Cleaning_Maintenance_Poruke_Nepotvdjeno_PromjeniSve", "Historija_PopulateGCGosti", "Historija_PopulateCGHistory", "Rates_PopulateGridTipKat", "Rates_PopulateCBOUsluge", "Rates_PopulateGrid", "Rates_Snimi", "Rates_LoadFields", "Rates_Brisi", "Statistika", "Resources_PopulatePG_Po_Sobama"}.Contains(op.Name) Then Return Nothing
+        If Not {"FrontDesk_PopulateSC", "FrontDesk_PopulateTipKat", "Zurnal_Snimi", "Zurnal_Load", "Zurnal_PopulateGrid", "Posjete_getSaldo", "Folio_PopulateGCGosti", "Folio_PopulateFolio", "Blagajna_PopulateRepositoryNacinPlacanja", "Fakture_PopulateGridSource", "Fakture_GetSaldo", "Fakture_NovaFaktura", "Cleaning_Maintenance_Poruke_Nepotvrdjeno_PopulateGrid", "Cleaning_Maintenance_Poruke_Nepotvdjeno_BrzaPromjenaStatusa", "Cleaning_Maintenance_Poruke_Nepotvdjeno_PromjeniSve", "Historija_PopulateGCGosti", "Historija_PopulateCGHistory", "Rates_PopulateGridTipKat", "Rates_PopulateCBOUsluge", "Rates_PopulateGrid", "Rates_Snimi", "Rates_LoadFields", "Rates_Brisi", "Statistika", "Resources_PopulatePG_Po_Sobama", "Complexi_PopulateGridArtikal", "Complexi_PopulateGridArtikal2", "Complexi_Snimi", "Complexi_LoadFields", "Complexi_Brisi"}.Contains(op.Name) Then Return Nothing
         Dim redovi = Function(porodica As String) As List(Of DataRow)
                          Dim ds = Kept(firma, porodica, False)
                          Return If(ds Is Nothing OrElse ds.Tables.Count = 0, New List(Of DataRow), ds.Tables(0).Rows.Cast(Of DataRow)().ToList())
@@ -169,6 +170,48 @@ Partial Public Class Store
                             d = d.AddDays(1)
                         End While
                     Next
+                Case "Complexi_PopulateGridArtikal", "Complexi_PopulateGridArtikal2", "Complexi_Snimi", "Complexi_LoadFields", "Complexi_Brisi"
+                    ' A package: a service of the warehouse (COM_ARTIKAL1) and its parts (COM_ARTIKAL2, price, frequency, quantity), family "Complexi".
+                    Dim ds = Kept(firma, "Complexi", True)
+                    If ds.Tables.Count = 0 Then
+                        Dim nova = ds.Tables.Add("tblComplexi")
+                        nova.Columns.Add("COM_ID", GetType(Integer)) : nova.Columns.Add("COM_OBJEKATID") : nova.Columns.Add("COM_ARTIKAL1") : nova.Columns.Add("COM_ARTIKAL2") : nova.Columns.Add("COM_CIJENA", GetType(Decimal))
+                        nova.Columns.Add("COM_FREQ") : nova.Columns.Add("COM_UCIJENI", GetType(Boolean)) : nova.Columns.Add("COM_KOL", GetType(Decimal)) : nova.Columns.Add("COM_Aktivno", GetType(Boolean)) : nova.Columns.Add("COM_VAUCHER", GetType(Boolean))
+                    End If
+                    Dim t = ds.Tables(0)
+                    Dim naziv = Function(sifra As Object) redovi("Artikli").Where(Function(a) s(a("ART_SIFRA")) = s(sifra)).Select(Function(a) s(a("ART_NAZIV"))).FirstOrDefault()
+                    Dim red = t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) s(r("COM_ID")) = s(vrijednost("ID")))
+                    Select Case op.Name
+                        Case "Complexi_Snimi"
+                            If red Is Nothing OrElse True.Equals(vrijednost("isNew")) Then red = t.Rows.Add(NajveciId(ds) + 1)
+                            For Each k In {({"COM_OBJEKATID", "ObjekatID"}), ({"COM_ARTIKAL1", "Sifra1"}), ({"COM_ARTIKAL2", "Sifra2"}), ({"COM_CIJENA", "Cijena"}), ({"COM_FREQ", "Freq"}), ({"COM_UCIJENI", "uCijeni"}), ({"COM_KOL", "Kol"}), ({"COM_Aktivno", "Aktivno"}), ({"COM_VAUCHER", "Vaucher"})}
+                                red(k(0)) = If(vrijednost(k(1)), DBNull.Value)
+                            Next
+                            izlaz("") = CInt(red("COM_ID"))
+                            Return izlaz
+                        Case "Complexi_Brisi"
+                            If red IsNot Nothing Then t.Rows.Remove(red)
+                            izlaz("") = ""
+                            Return izlaz
+                        Case "Complexi_PopulateGridArtikal"
+                            ' The services priced in the warehouse, each with whether it has parts (Ima).
+                            Dim a = odgovor.Tables.Add("Artikli")
+                            a.Columns.Add("ART_SIFRA") : a.Columns.Add("ART_NAZIV") : a.Columns.Add("Ima", GetType(Boolean)) : a.Columns.Add("SKC_CIJENASA", GetType(Decimal))
+                            For Each c In redovi("SkladCijene_Stream").Where(Function(x) s(x("SKC_SKLADISTE")) = s(vrijednost("Skladiste"))).OrderBy(Function(x) s(x("SKC_SIFRA")))
+                                a.Rows.Add(c("SKC_SIFRA"), naziv(c("SKC_SIFRA")), t.Rows.Cast(Of DataRow)().Any(Function(r) s(r("COM_ARTIKAL1")) = s(c("SKC_SIFRA"))), c("SKC_CIJENASA"))
+                            Next
+                        Case Else
+                            ' One part (LoadFields), or the parts of the property's service with their names.
+                            Dim k = t.Clone()
+                            k.Columns.Add("ART_NAZIV")
+                            For Each r As DataRow In t.Rows
+                                If If(op.Name = "Complexi_LoadFields", r Is red, s(r("COM_ARTIKAL1")) = s(vrijednost("Artikal")) AndAlso s(r("COM_OBJEKATID")) = s(vrijednost("Objekat"))) Then
+                                    k.ImportRow(r)
+                                    k.Rows(k.Rows.Count - 1)("ART_NAZIV") = naziv(r("COM_ARTIKAL2"))
+                                End If
+                            Next
+                            odgovor.Tables.Add(k)
+                    End Select
                 Case "FrontDesk_PopulateTipKat"
                     ' The all-rooms row ("0"), then each type|category the property's rooms have.
                     Dim t = odgovor.Tables.Add("TipKat")

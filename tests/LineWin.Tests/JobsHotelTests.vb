@@ -31,10 +31,12 @@ Public Class JobsHotelTests
         ' The hotel's services: articles priced in its front-desk warehouse (10), and a country for the guests.
         File.WriteAllText(Path.Combine(folder, "Artikli.xml"), "<Artikli><tblArtikli><ART_SIFRA>N1</ART_SIFRA><ART_TARIFA>E</ART_TARIFA><ART_NAZIV>Nocenje</ART_NAZIV><ART_JM>kom</ART_JM><ART_GRUPA>1</ART_GRUPA></tblArtikli>" &
                           "<tblArtikli><ART_SIFRA>P1</ART_SIFRA><ART_TARIFA>E</ART_TARIFA><ART_NAZIV>Polupansion</ART_NAZIV><ART_JM>kom</ART_JM><ART_GRUPA>1</ART_GRUPA></tblArtikli>" &
+                          "<tblArtikli><ART_SIFRA>D1</ART_SIFRA><ART_TARIFA>E</ART_TARIFA><ART_NAZIV>Dorucak</ART_NAZIV><ART_JM>kom</ART_JM><ART_GRUPA>1</ART_GRUPA></tblArtikli>" &
                           "<tblArtikli><ART_SIFRA>M1</ART_SIFRA><ART_NAZIV>Mineralna voda</ART_NAZIV><ART_JM>kom</ART_JM><ART_GRUPA>1</ART_GRUPA><ART_TARIFA>E</ART_TARIFA><ART_VRSTA>0</ART_VRSTA><ART_AKTIVNO>true</ART_AKTIVNO></tblArtikli></Artikli>")
         File.WriteAllText(Path.Combine(folder, "Tarife.xml"), "<Tarife><tblTarife><TAR_BROJ>E</TAR_BROJ><TAR_NAZIV>PDV 17%</TAR_NAZIV><TAR_POSTO>17</TAR_POSTO><TAR_Aktivno>1</TAR_Aktivno></tblTarife></Tarife>")
         File.WriteAllText(Path.Combine(folder, "SkladCijene_Stream.xml"), "<SkladCijene_Stream><tblSkladCijene><SKC_SKLADISTE>10</SKC_SKLADISTE><SKC_SIFRA>N1</SKC_SIFRA><SKC_CIJENASA>80</SKC_CIJENASA><SKC_AKTIVNO>1</SKC_AKTIVNO></tblSkladCijene>" &
                           "<tblSkladCijene><SKC_SKLADISTE>10</SKC_SKLADISTE><SKC_SIFRA>P1</SKC_SIFRA><SKC_CIJENASA>110</SKC_CIJENASA><SKC_AKTIVNO>1</SKC_AKTIVNO></tblSkladCijene>" &
+                          "<tblSkladCijene><SKC_SKLADISTE>10</SKC_SKLADISTE><SKC_SIFRA>D1</SKC_SIFRA><SKC_CIJENASA>15</SKC_CIJENASA><SKC_AKTIVNO>1</SKC_AKTIVNO></tblSkladCijene>" &
                           "<tblSkladCijene><SKC_SKLADISTE>11</SKC_SKLADISTE><SKC_SIFRA>M1</SKC_SIFRA><SKC_NC>2</SKC_NC><SKC_CIJENABEZ>2.99</SKC_CIJENABEZ><SKC_CIJENASA>3.5</SKC_CIJENASA><SKC_AKTIVNO>1</SKC_AKTIVNO></tblSkladCijene></SkladCijene_Stream>")
         ' The construction work types (the program reads them, it has no save of them).
         File.WriteAllText(Path.Combine(folder, "NormeVrsteRadova.xml"), "<NormeVrsteRadova><tblVrsteRadova><VR_ID>03</VR_ID><VR_NAZIV>Zemljani radovi</VR_NAZIV></tblVrsteRadova>" &
@@ -416,7 +418,7 @@ Public Class JobsHotelTests
             SobeHotela(f)
             Dim r = Otvori(Of RatesForm)(f, f.rpHOTEL, f.hotRates)
             Assert.Equal({"DBL|LUX"}, Redovi(r.GridView1).Select(Function(x) CStr(x("SOB_TIPID")) & "|" & CStr(x("SOB_KATEGORIJAID"))))
-            Assert.Equal({"N1", "P1"}, CType(r.cboUsluga.Properties.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(x) CStr(x("VM"))).OrderBy(Function(x) x))
+            Assert.Equal({"D1", "N1", "P1"}, CType(r.cboUsluga.Properties.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(x) CStr(x("VM"))).OrderBy(Function(x) x))
             For Each usluga In {"N1", "P1"}
                 Klik(r.btnNovi)
                 Assert.Equal("DBL", r.txtTip.Text)
@@ -486,6 +488,40 @@ Public Class JobsHotelTests
             Assert.DoesNotContain(Today, soba("101"))
             Assert.Contains(Today.AddDays(1), soba("101"))
             r.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub HotelComplexSavesThePartsOfAPackageServiceAndWarnsOfAMissingPart()
+        Using f = Glavna()
+            Hotel(f)
+            Dim c = Otvori(Of ComplexniForm)(f, f.rpHOTEL, f.hotComplex)
+            Dim naUslugu = Sub(sifra As String) c.GridView1.FocusedRowHandle = Redovi(c.GridView1).FindIndex(Function(r) CStr(r("ART_SIFRA")) = sifra)
+            Assert.Equal({"D1", "N1", "P1"}, Redovi(c.GridView1).Select(Function(r) CStr(r("ART_SIFRA"))))
+            ' Half board (P1, 110): a night (N1, 80) and a breakfast (D1, 15, each day); once without a part.
+            naUslugu("P1")
+            For Each par In {({"N1", "80"}), ({"D1", "15"})}
+                Klik(c.btnNovi)
+                c.cboArtikal2.EditValue = par(0)
+                c.ceCijena.EditValue = CDec(par(1))
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(c.btnPrintaj)))
+            Next
+            Klik(c.btnNovi)
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(c.btnPrintaj)))
+            Klik(c.btnIzlaz)
+            c.Close()
+            c = Otvori(Of ComplexniForm)(f, f.rpHOTEL, f.hotComplex)
+            Assert.True(CBool(Redovi(c.GridView1).Single(Function(r) CStr(r("ART_SIFRA")) = "P1")("Ima")))
+            Assert.False(CBool(Redovi(c.GridView1).Single(Function(r) CStr(r("ART_SIFRA")) = "N1")("Ima")))
+            naUslugu("N1")
+            naUslugu("P1")
+            Dim dijelovi = Redovi(c.GView).ToDictionary(Function(r) CStr(r("ART_NAZIV")), Function(r) CDec(r("COM_CIJENA")))
+            Assert.Equal(80D, dijelovi("Nocenje"))
+            Assert.Equal(15D, dijelovi("Dorucak"))
+            Assert.Equal(2, dijelovi.Count)
+            naUslugu("N1")
+            Assert.Equal(0, c.GView.RowCount)
+            c.Close()
         End Using
     End Sub
 
