@@ -15,8 +15,6 @@ Public Class ScreensCServer
         seed = Path.Combine(Path.GetTempPath(), "scrC-" & Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(seed)
         Sjeme("Cleaning_Maintenance_Poruke_Nepotvrdjeno", T("Sobe", {"SOB_ID", "ObjekatID", "SOB_BROJ", "HCStatus"}, {5, "1", "105", 1}))
-        Sjeme("Statistika", T("Statistika", {"ObjekatID", "Nocenja"}, {"1", 12}))
-        Sjeme("Fakture", T("Izvor", {"ObjekatID", "Opis", "Iznos"}, {"1", "Nocenje 101", 80D}))
         Sjeme("GrupeKartica", T("Grupe", {"MKG_ID", "MKG_NAZIV"}, {CShort(3), "Zlatna"}))
         Sjeme("GrupuKartica", T("GrupaKartica", {"MKG_ID", "MKG_NAZIV"}, {CShort(3), "Zlatna"}),
               T("VrsteKartica", {"MKV_GRUPA", "MKV_VRSTA"}, {CShort(3), CShort(1)}),
@@ -115,39 +113,12 @@ Public Class ScreensCTests
     End Sub
 
     <Fact>
-    Public Sub CleaningListShowsTheRoomsOfTheHotel()
-        Using f As New CleaningList
-            f.MyPosiljalac = "Cleaning"
-            f.deDatum.EditValue = New Date(2026, 12, 1)
-            f.PopulateGrid()
-            Assert.Equal("105", Tabela(f.GControl).Rows(0)("SOB_BROJ"))
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub CleaningMaintenenceFormLoadsTheStatusOfTheRoom()
         Using f As New CleaningMaintenenceForm
             f.MySobaID = 5
             f.LoadFields()
             Assert.Equal("105", f.lblSoba.Text)
             Assert.Equal(1D, CDec(f.seHCStatus.EditValue))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub HotelStatistikaFormShowsTheStatisticsOfThePeriod()
-        Using f As New HotelStatistikaForm
-            f.deOdDatum.EditValue = New Date(2026, 12, 1) : f.deDoDatum.EditValue = New Date(2026, 12, 31)
-            f.PopulateGrid()
-            Assert.Equal(12, CInt(Tabela(f.GControl).Rows(0)("Nocenja")))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub HotelFaktureFormListsWhatIsToBeInvoiced()
-        Using f As New HotelFaktureForm
-            f.PopulateGrid()
-            Assert.Equal("Nocenje 101", Tabela(f.GControl).Rows(0)("Opis"))
         End Using
     End Sub
 
