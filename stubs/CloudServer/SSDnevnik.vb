@@ -12,7 +12,8 @@ Partial Public Class Store
                 Case "PopulateTreeListView_Stalna"
                     Dim t As New DataTable("Nalozi")
                     t.Columns.Add("SSM_VN") : t.Columns.Add("SSM_NALOG") : t.Columns.Add("SSM_DATNALOG", GetType(Date)) : t.Columns.Add("SSM_GODINA", GetType(Short)) : t.Columns.Add("LokalniID")
-                    For Each r In stavke
+                    ' The daily journal (iVrsta 0) holds the unposted orders; a year (2) or a month of a year (1) the posted ones.
+                    For Each r In stavke.Where(Function(x) If(CShort(ulaz("iVrsta")) = 0, Not True.Equals(x("SSM_KNJIZENO")), True.Equals(x("SSM_KNJIZENO")) AndAlso CDate(x("SSM_DATNALOG")).Year = CInt(ulaz("iGodina")) AndAlso (CShort(ulaz("iVrsta")) = 2 OrElse CDate(x("SSM_DATNALOG")).Month = CInt(ulaz("iMjesec")))))
                         Dim godina = CShort(CDate(r("SSM_DATNALOG")).Year)
                         Dim kljuc = r("SSM_VN") & "-" & r("SSM_NALOG") & "-" & godina
                         If t.Select("LokalniID = '" & kljuc.Replace("'", "''") & "'").Length = 0 Then t.Rows.Add(r("SSM_VN"), r("SSM_NALOG"), r("SSM_DATNALOG"), godina, kljuc)

@@ -1,0 +1,153 @@
+' Stand-in cloud server: the fixed-asset journal's computed answers (CloudGK), worked out from the journal's kept lines
+' (family SSStavke, SSDnevnik.vb), the asset list (family Stalna: SS_NOMGRUPA, SS_OBRJED) and the nomenclature groups
+' (family NomGrupe: NG_POSTOTAK the yearly rate, NG_KONTO the asset's account, NG_KONTOISP its value correction,
+' NG_KONTOAM the depreciation cost, NG_KONTORAS the write-off cost): the assets for the service jobs with their debit,
+' credit and balance, the depreciation (by months or days) and write-off journals, the posting of an order (its lines
+' marked posted and, with the ledger, written to family GKStavke), the deletes of lines and orders, and the assets'
+' tiles (list and print).
+Partial Public Class Store
+
+    Private Shared ReadOnly StalnaOperacije As String() = {"PopulateGW_Stalna_Servisi", "Amortizacija_Stalna", "AmortizacijaDnevna_Stalna", "Rashod_Stalna", "Knjizi_Stalna", "BrisiNalog_Stalna", "BrisiStavku_Stalna", "PopulateGridPlociceSQL", "StalnaPlocice"}
+
+    Private Shared Function SSIznos(r As DataRow, kolona As String) As Decimal
+        Return If(r.Table.Columns.Contains(kolona) AndAlso Not IsDBNull(r(kolona)), CDec(r(kolona)), 0D)
+    End Function
+
+    ''' <summary>A kept family's first table's rows (none when nothing is kept).</summary>
+    Private Function SSRedovi(firma As String, porodica As String) As DataRow()
+        Dim ds = Kept(firma, porodica, False)
+        Return If(ds Is Nothing OrElse ds.Tables.Count = 0, New DataRow() {}, ds.Tables(0).Rows.Cast(Of DataRow)().ToArray())
+    End Function
+
+    ''' <summary>The answer of one of StalnaOperacije; Nothing for any other operation.</summary>
+    Private Function StalnaSredstva(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        If op.Contract <> "ICloudGK" OrElse Not StalnaOperacije.Contains(op.Name) Then Return Nothing
+        SyncLock _lock
+            Dim stavke = Kept(firma, "SSStavke", True)
+            If stavke.Tables.Count = 0 Then
+                Dim t As New DataTable("tblSSMaster")
+                For Each k In {"SSM_ID:Int32", "SSM_VN", "SSM_NALOG", "SSM_DATNALOG:DateTime", "SSM_GODINA:Int16", "SSM_SIFRA", "SSM_PROTUKONTO", "SSM_OPIS", "SSM_DOK", "SSM_DATDOK:DateTime", "SSM_DUGUJE:Decimal", "SSM_POTRAZUJE:Decimal", "SSM_SALDO:Decimal", "SSM_KNJIZENO:Boolean"}
+                    Dim d = k.Split(":"c)
+                    t.Columns.Add(d(0), If(d.Length > 1, Type.GetType("System." & d(1)), GetType(String)))
+                Next
+                stavke.Tables.Add(t)
+            End If
+            Dim linije = stavke.Tables(0)
+            Dim sredstva = SSRedovi(firma, "Stalna")
+            Dim grupe = SSRedovi(firma, "NomGrupe")
+            Dim grupa = Function(sifra As String) As DataRow
+                            Dim s = sredstva.FirstOrDefault(Function(x) Convert.ToString(x("SS_SIFRA")) = sifra)
+                            If s Is Nothing Then Return Nothing
+                            Return grupe.FirstOrDefault(Function(g) Convert.ToString(g("NG_GRUPA")) = Convert.ToString(s("SS_NOMGRUPA")))
+                        End Function
+            Dim saldo = Function(sifra As String) linije.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("SSM_SIFRA")) = sifra).Sum(Function(x) SSIznos(x, "SSM_DUGUJE") - SSIznos(x, "SSM_POTRAZUJE"))
+            Select Case op.Name
+                Case "PopulateGW_Stalna_Servisi"
+                    ' Each asset with its journal's debit, credit and balance; those with nothing left are not offered.
+                    Dim t As New DataTable("Servisi")
+                    t.Columns.Add("SS_SIFRA") : t.Columns.Add("SS_NAZIV") : t.Columns.Add("SS_DATUMNAB", GetType(Date)) : t.Columns.Add("OJ_NAZIV") : t.Columns.Add("SS_NOMGRUPA")
+                    t.Columns.Add("DUG", GetType(Decimal)) : t.Columns.Add("POT", GetType(Decimal)) : t.Columns.Add("SAL", GetType(Decimal))
+                    Dim jedinice = SSRedovi(firma, "ObrJed")
+                    For Each s In sredstva
+                        Dim sifra = Convert.ToString(s("SS_SIFRA"))
+                        Dim njegove = linije.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("SSM_SIFRA")) = sifra).ToList()
+                        Dim dug = njegove.Sum(Function(x) SSIznos(x, "SSM_DUGUJE")), pot = njegove.Sum(Function(x) SSIznos(x, "SSM_POTRAZUJE"))
+                        If dug - pot <= 0 Then Continue For
+                        Dim oj = jedinice.FirstOrDefault(Function(j) Convert.ToString(j("OJ_ID")) = Convert.ToString(s("SS_OBRJED")))
+                        t.Rows.Add(sifra, s("SS_NAZIV"), s("SS_DATUMNAB"), If(oj Is Nothing, DBNull.Value, oj("OJ_NAZIV")), s("SS_NOMGRUPA"), dug, pot, dug - pot)
+                    Next
+                    Dim odgovor As New DataSet("Servisi")
+                    odgovor.Tables.Add(t)
+                    Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
+                Case "PopulateGridPlociceSQL", "StalnaPlocice"
+                    ' The assets' tiles: each asset with its group's and unit's names (the tiles' print: F1 code, F2 name, F3 group,
+                    ' F4 unit, NAPOMENA the note). The print's list of codes comes encrypted: it is not read, all assets are given.
+                    Dim ploce = op.Name = "StalnaPlocice"
+                    Dim t As New DataTable(If(ploce, "DTFIELED5", "Plocice"))
+                    For Each k In If(ploce, {"F1", "F2", "F3", "F4", "F5", "NAPOMENA"}, {"SS_SIFRA", "SS_NAZIV", "SS_DATUMNAB", "SS_NOMGRUPA", "NG_NAZIV", "OBRJED", "SS_TEXT"})
+                        t.Columns.Add(k, If(k = "SS_DATUMNAB", GetType(Date), GetType(String)))
+                    Next
+                    Dim jedinice = SSRedovi(firma, "ObrJed")
+                    For Each s In sredstva
+                        Dim g = grupa(Convert.ToString(s("SS_SIFRA")))
+                        Dim oj = jedinice.FirstOrDefault(Function(j) Convert.ToString(j("OJ_ID")) = Convert.ToString(s("SS_OBRJED")))
+                        Dim ng = If(g Is Nothing, DBNull.Value, g("NG_NAZIV")), ojNaziv = If(oj Is Nothing, DBNull.Value, oj("OJ_NAZIV"))
+                        If ploce Then t.Rows.Add(s("SS_SIFRA"), s("SS_NAZIV"), ng, ojNaziv, DBNull.Value, s("SS_TEXT")) Else t.Rows.Add(s("SS_SIFRA"), s("SS_NAZIV"), s("SS_DATUMNAB"), s("SS_NOMGRUPA"), ng, ojNaziv, s("SS_TEXT"))
+                    Next
+                    Dim odgovor As New DataSet("DS_Reports1")
+                    odgovor.Tables.Add(t)
+                    Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
+                Case "Amortizacija_Stalna", "AmortizacijaDnevna_Stalna", "Rashod_Stalna"
+                    ' One credit line per listed asset ('A','B'): depreciation is the purchase debit at the group's yearly rate for
+                    ' the months (or days) of the period, no more than the balance; a write-off credits the whole balance.
+                    Dim rashod = op.Name = "Rashod_Stalna"
+                    Dim vn = If(rashod, "RASS", "AMOR")
+                    Dim doDat = CDate(ulaz("DoDat"))
+                    Dim broj = linije.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("SSM_VN")) = vn AndAlso CDate(x("SSM_DATNALOG")).Year = doDat.Year).Select(Function(x) CInt(Val(x("SSM_NALOG")))).DefaultIfEmpty(0).Max() + 1
+                    Dim nalog = broj.ToString("000000")
+                    Dim id = linije.Rows.Cast(Of DataRow)().Select(Function(x) SSIznos(x, "SSM_ID")).DefaultIfEmpty(0D).Max()
+                    Dim opis = Convert.ToString(ulaz("Opis"))
+                    For Each sifra In Convert.ToString(ulaz(If(rashod, "NizKandidata", "xNizKandidata"))).Split(","c).Select(Function(x) x.Trim().Trim("'"c)).Where(Function(x) x <> "")
+                        Dim g = grupa(sifra)
+                        Dim ostatak = saldo(sifra)
+                        Dim iznos = ostatak
+                        If Not rashod Then
+                            Dim odDat = CDate(ulaz("OdDat"))
+                            Dim dug = linije.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("SSM_SIFRA")) = sifra).Sum(Function(x) SSIznos(x, "SSM_DUGUJE"))
+                            Dim stopa = If(g Is Nothing, 0D, SSIznos(g, "NG_POSTOTAK")) / 100D
+                            Dim dio = If(op.Name = "Amortizacija_Stalna", ((doDat.Year - odDat.Year) * 12 + doDat.Month - odDat.Month + 1) / 12D,
+                                         CDec((doDat.Date - odDat.Date).Days + 1) / If(Date.IsLeapYear(doDat.Year), 366D, 365D))
+                            iznos = Math.Min(Math.Round(dug * stopa * dio, 2), ostatak)
+                        End If
+                        If iznos <= 0 Then Continue For
+                        id += 1
+                        Dim r = linije.NewRow()
+                        r("SSM_ID") = id : r("SSM_VN") = vn : r("SSM_NALOG") = nalog : r("SSM_DATNALOG") = doDat : r("SSM_GODINA") = doDat.Year
+                        r("SSM_SIFRA") = sifra : r("SSM_DOK") = vn & "-" & nalog : r("SSM_DATDOK") = doDat
+                        r("SSM_PROTUKONTO") = If(g Is Nothing, DBNull.Value, g(If(rashod, "NG_KONTORAS", "NG_KONTOAM")))
+                        r("SSM_OPIS") = opis : r("SSM_DUGUJE") = 0D : r("SSM_POTRAZUJE") = iznos : r("SSM_SALDO") = -iznos : r("SSM_KNJIZENO") = False
+                        linije.Rows.Add(r)
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", If(linije.Select("SSM_VN = '" & vn & "' AND SSM_NALOG = '" & nalog & "'").Length = 0, "ERROR:", nalog)}}
+                Case "Knjizi_Stalna"
+                    ' The orders sent (FIELD1 kind, FIELD2 number, FIELD3 date) are marked posted; with the ledger (bSaGK) each
+                    ' line goes to the asset's account (the value correction's for depreciation) against its counter-account.
+                    Dim gk = If(CBool(ulaz("bSaGK")), Kept(firma, "GKStavke", True), Nothing)
+                    Dim proknjizeno = 0
+                    For Each n As DataRow In CType(ulaz("xDS"), DataSet).Tables(0).Rows
+                        For Each r In linije.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("SSM_VN")) = Convert.ToString(n("FIELD1")) AndAlso Convert.ToString(x("SSM_NALOG")) = Convert.ToString(n("FIELD2")) AndAlso CDate(x("SSM_DATNALOG")).Date = CDate(n("FIELD3")).Date AndAlso Not True.Equals(x("SSM_KNJIZENO"))).ToList()
+                            r("SSM_KNJIZENO") = True
+                            proknjizeno += 1
+                            If gk Is Nothing OrElse gk.Tables.Count = 0 Then Continue For
+                            Dim g = grupa(Convert.ToString(r("SSM_SIFRA")))
+                            Dim konto = If(g Is Nothing, "", Convert.ToString(g(If(Convert.ToString(r("SSM_VN")) = "AMOR", "NG_KONTOISP", "NG_KONTO"))))
+                            Dim gkId = gk.Tables(0).Rows.Cast(Of DataRow)().Select(Function(x) SSIznos(x, "GKM_ID")).DefaultIfEmpty(0D).Max()
+                            For Each strana In {Tuple.Create(konto, Convert.ToString(r("SSM_PROTUKONTO")), False), Tuple.Create(Convert.ToString(r("SSM_PROTUKONTO")), konto, True)}
+                                If strana.Item1 = "" Then Continue For
+                                gkId += 1
+                                Dim dug = If(strana.Item3, SSIznos(r, "SSM_POTRAZUJE"), SSIznos(r, "SSM_DUGUJE")), pot = If(strana.Item3, SSIznos(r, "SSM_DUGUJE"), SSIznos(r, "SSM_POTRAZUJE"))
+                                Dim l = gk.Tables(0).NewRow()
+                                l("GKM_ID") = gkId : l("GKM_VN") = r("SSM_VN") : l("GKM_NALOG") = r("SSM_NALOG") : l("GKM_DATNALOG") = r("SSM_DATNALOG") : l("GKM_GODINA") = CDate(r("SSM_DATNALOG")).Year
+                                l("GKM_KONTO") = strana.Item1 : l("GKM_PROTUKONTO") = strana.Item2 : l("GKM_OPIS") = r("SSM_OPIS") : l("GKM_DOK") = r("SSM_DOK") : l("GKM_DATDOK") = r("SSM_DATDOK")
+                                l("GKM_DUGUJE") = dug : l("GKM_POTRAZUJE") = pot : l("GKM_SALDO") = dug - pot : l("GKM_KNJIZENO") = True
+                                gk.Tables(0).Rows.Add(l)
+                            Next
+                        Next
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", proknjizeno > 0}, {"sMessage", ""}}
+                Case "BrisiNalog_Stalna"
+                    ' An order's unposted lines (kind, number and the year of its date).
+                    Dim brisati = linije.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("SSM_VN")) = Convert.ToString(ulaz("VN")) AndAlso Convert.ToString(x("SSM_NALOG")) = Convert.ToString(ulaz("Nalog")) AndAlso CDate(x("SSM_DATNALOG")).Year = CInt(ulaz("Godina")) AndAlso Not True.Equals(x("SSM_KNJIZENO"))).ToList()
+                    brisati.ForEach(Sub(x) linije.Rows.Remove(x))
+                    Return New Dictionary(Of String, Object) From {{"", brisati.Count > 0}, {"sMessage", ""}}
+                Case Else
+                    ' BrisiStavku_Stalna: the listed lines ("1,2,3") by id.
+                    Dim ids = Convert.ToString(ulaz("xStavke")).Split(","c).Select(Function(x) x.Trim()).ToList()
+                    Dim brisati = linije.Rows.Cast(Of DataRow)().Where(Function(x) ids.Contains(Convert.ToString(x("SSM_ID")))).ToList()
+                    brisati.ForEach(Sub(x) linije.Rows.Remove(x))
+                    Return New Dictionary(Of String, Object) From {{"", brisati.Count > 0}, {"sMessage", ""}}
+            End Select
+        End SyncLock
+    End Function
+
+End Class
