@@ -3,11 +3,11 @@
 ' (family NomGrupe: NG_POSTOTAK the yearly rate, NG_KONTO the asset's account, NG_KONTOISP its value correction,
 ' NG_KONTOAM the depreciation cost, NG_KONTORAS the write-off cost): the assets for the service jobs with their debit,
 ' credit and balance, the depreciation (by months or days) and write-off journals, the posting of an order (its lines
-' marked posted and, with the ledger, written to family GKStavke), the deletes of lines and orders, and the assets'
-' tiles (list and print).
+' marked posted and, with the ledger, written to family GKStavke), the deletes of lines and orders, the
+' posted orders of a year and the assets' tiles (list and print).
 Partial Public Class Store
 
-    Private Shared ReadOnly StalnaOperacije As String() = {"PopulateGW_Stalna_Servisi", "Amortizacija_Stalna", "AmortizacijaDnevna_Stalna", "Rashod_Stalna", "Knjizi_Stalna", "BrisiNalog_Stalna", "BrisiStavku_Stalna", "PopulateGridPlociceSQL", "StalnaPlocice"}
+    Private Shared ReadOnly StalnaOperacije As String() = {"PopulateGW_Stalna_Servisi", "Amortizacija_Stalna", "AmortizacijaDnevna_Stalna", "Rashod_Stalna", "Knjizi_Stalna", "BrisiNalog_Stalna", "BrisiStavku_Stalna", "PopulateGridPlociceSQL", "StalnaPlocice", "PopulateGridNaloga_Stalna"}
 
     Private Shared Function SSIznos(r As DataRow, kolona As String) As Decimal
         Return If(r.Table.Columns.Contains(kolona) AndAlso Not IsDBNull(r(kolona)), CDec(r(kolona)), 0D)
@@ -57,6 +57,20 @@ Partial Public Class Store
                         t.Rows.Add(sifra, s("SS_NAZIV"), s("SS_DATUMNAB"), If(oj Is Nothing, DBNull.Value, oj("OJ_NAZIV")), s("SS_NOMGRUPA"), dug, pot, dug - pot)
                     Next
                     Dim odgovor As New DataSet("Servisi")
+                    odgovor.Tables.Add(t)
+                    Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
+                Case "PopulateGridNaloga_Stalna"
+                    ' The posted orders of the period's year (Period: " AND YEAR(GKM_DATNALOG) = 2026"), with their kind's name.
+                    Dim godina = CInt(Val(Text.RegularExpressions.Regex.Match(Convert.ToString(ulaz("Period")), "\d{4}").Value))
+                    Dim vrste = SSRedovi(firma, "VrsteNaloga")
+                    Dim t As New DataTable("Nalozi")
+                    t.Columns.Add("VN") : t.Columns.Add("NALOG") : t.Columns.Add("DATNALOG", GetType(Date)) : t.Columns.Add("GODINA", GetType(Short)) : t.Columns.Add("VN_NAZIV")
+                    For Each r In linije.Rows.Cast(Of DataRow)().Where(Function(x) True.Equals(x("SSM_KNJIZENO")) AndAlso CDate(x("SSM_DATNALOG")).Year = godina)
+                        If t.Select("VN = '" & Convert.ToString(r("SSM_VN")).Replace("'", "''") & "' AND NALOG = '" & Convert.ToString(r("SSM_NALOG")).Replace("'", "''") & "'").Length > 0 Then Continue For
+                        Dim v = vrste.FirstOrDefault(Function(x) Convert.ToString(x("VN")) = Convert.ToString(r("SSM_VN")))
+                        t.Rows.Add(r("SSM_VN"), r("SSM_NALOG"), r("SSM_DATNALOG"), godina, If(v Is Nothing, DBNull.Value, v("VN_NAZIV")))
+                    Next
+                    Dim odgovor As New DataSet("Nalozi")
                     odgovor.Tables.Add(t)
                     Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
                 Case "PopulateGridPlociceSQL", "StalnaPlocice"

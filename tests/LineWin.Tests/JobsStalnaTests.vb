@@ -222,4 +222,30 @@ Public Class JobsStalnaTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AssetTilesListTheAssetsWithTheirGroupAndPrintTheChosenOnes()
+        Sredstva()
+        Assert.True(SacekajDok(Function() classSSSifrarnik.PopulateGridPlociceSQL().Rows.Count = 2))
+        Using f As New MainForm
+            Dim p = Pokreni(Of SSUpitnaPlocice)(f, f.rpSiS, f.btnSSPlocice)
+            Assert.Equal(2, p.GView.RowCount)
+            Assert.Equal({"Laptop", "Printer"}, {0, 1}.Select(Function(i) CStr(p.GView.GetRowCellValue(i, p.colSS_NAZIV))).OrderBy(Function(x) x))
+            Assert.All({0, 1}, Sub(i) Assert.Equal("Racunari", CStr(p.GView.GetRowCellValue(i, p.colNG_NAZIV))))
+            ' The mistake: print with no tile chosen.
+            p.GView.ClearSelection()
+            Assert.Equal(1, Odgovori(DialogResult.OK, Sub() Klik(p.btnPrint)))
+            ' All chosen: the tiles' preview of both assets.
+            p.GView.SelectAll()
+            Dim prije = Application.OpenForms.Count
+            Klik(p.btnPrint)
+            Assert.Equal(prije + 1, Application.OpenForms.Count)
+            Application.OpenForms.Cast(Of Form)().Last().Close()
+            p.Close()
+        End Using
+        Using r As New PlociceReport(String.Empty)
+            Dim ploce = CType(r.DataSource, DataTable)
+            Assert.Equal({"100", "101"}, ploce.Rows.Cast(Of DataRow)().Select(Function(x) CStr(x("F1"))).OrderBy(Function(x) x))
+        End Using
+    End Sub
+
 End Class
