@@ -4,10 +4,10 @@
 ' NG_KONTOAM the depreciation cost, NG_KONTORAS the write-off cost): the assets for the service jobs with their debit,
 ' credit and balance, the depreciation (by months or days) and write-off journals, the posting of an order (its lines
 ' marked posted and, with the ledger, written to family GKStavke), the deletes of lines and orders, the
-' posted orders of a year and the assets' tiles (list and print).
+' posted orders of a year, the recapitulation of a period and the assets' tiles (list and print).
 Partial Public Class Store
 
-    Private Shared ReadOnly StalnaOperacije As String() = {"PopulateGW_Stalna_Servisi", "Amortizacija_Stalna", "AmortizacijaDnevna_Stalna", "Rashod_Stalna", "Knjizi_Stalna", "BrisiNalog_Stalna", "BrisiStavku_Stalna", "PopulateGridPlociceSQL", "StalnaPlocice", "PopulateGridNaloga_Stalna"}
+    Private Shared ReadOnly StalnaOperacije As String() = {"PopulateGW_Stalna_Servisi", "Amortizacija_Stalna", "AmortizacijaDnevna_Stalna", "Rashod_Stalna", "Knjizi_Stalna", "BrisiNalog_Stalna", "BrisiStavku_Stalna", "PopulateGridPlociceSQL", "StalnaPlocice", "PopulateGridNaloga_Stalna", "StalnaRekapitulacija"}
 
     Private Shared Function SSIznos(r As DataRow, kolona As String) As Decimal
         Return If(r.Table.Columns.Contains(kolona) AndAlso Not IsDBNull(r(kolona)), CDec(r(kolona)), 0D)
@@ -22,6 +22,8 @@ Partial Public Class Store
     ''' <summary>The answer of one of StalnaOperacije; Nothing for any other operation.</summary>
     Private Function StalnaSredstva(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
         If op.Contract <> "ICloudGK" OrElse Not StalnaOperacije.Contains(op.Name) Then Return Nothing
+        ' The recapitulation names its company FrimaID.
+        If ulaz.ContainsKey("FrimaID") Then firma = Convert.ToString(ulaz("FrimaID"))
         SyncLock _lock
             Dim stavke = Kept(firma, "SSStavke", True)
             If stavke.Tables.Count = 0 Then
@@ -57,6 +59,33 @@ Partial Public Class Store
                         t.Rows.Add(sifra, s("SS_NAZIV"), s("SS_DATUMNAB"), If(oj Is Nothing, DBNull.Value, oj("OJ_NAZIV")), s("SS_NOMGRUPA"), dug, pot, dug - pot)
                     Next
                     Dim odgovor As New DataSet("Servisi")
+                    odgovor.Tables.Add(t)
+                    Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
+                Case "StalnaRekapitulacija"
+                    ' Each asset's posted lines by document date (isDatNalog 1: by order date): before the period (POC), in it
+                    ' (TEK: purchases, depreciation, and a write-off's purchase value and what was written off of it before),
+                    ' and at its end (KRAJ).
+                    Dim odDat = CDate(ulaz("OdDat")).Date, doDat = CDate(ulaz("DoDat")).Date
+                    Dim datum = If(CInt(ulaz("isDatNalog")) = 1, "SSM_DATNALOG", "SSM_DATDOK")
+                    Dim t As New DataTable("DTStalnaRekapitulacija")
+                    t.Columns.Add("SIFRA") : t.Columns.Add("NAZIV") : t.Columns.Add("DATUM", GetType(Date)) : t.Columns.Add("GRUPA")
+                    For Each k In {"POC_DUG", "POC_POT", "POC_SAL", "TEK_NAB", "TEK_RAS_NAB", "TEK_RAS_OTP", "TEK_AMORT", "KRAJ_DUG", "KRAJ_POT", "KRAJ_SAL"}
+                        t.Columns.Add(k, GetType(Decimal))
+                    Next
+                    For Each s In sredstva
+                        Dim sifra = Convert.ToString(s("SS_SIFRA"))
+                        Dim njegove = linije.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("SSM_SIFRA")) = sifra AndAlso True.Equals(x("SSM_KNJIZENO")) AndAlso Not IsDBNull(x(datum)) AndAlso CDate(x(datum)).Date <= doDat).ToList()
+                        If njegove.Count = 0 Then Continue For
+                        Dim prije = njegove.Where(Function(x) CDate(x(datum)).Date < odDat).ToList(), u = njegove.Except(prije).ToList()
+                        Dim pocDug = prije.Sum(Function(x) SSIznos(x, "SSM_DUGUJE")), pocPot = prije.Sum(Function(x) SSIznos(x, "SSM_POTRAZUJE"))
+                        Dim rashodi = u.Where(Function(x) Convert.ToString(x("SSM_VN")) = "RASS").ToList()
+                        Dim nab = u.Except(rashodi).Where(Function(x) Convert.ToString(x("SSM_VN")) <> "AMOR").Sum(Function(x) SSIznos(x, "SSM_DUGUJE"))
+                        Dim amort = u.Where(Function(x) Convert.ToString(x("SSM_VN")) = "AMOR").Sum(Function(x) SSIznos(x, "SSM_POTRAZUJE"))
+                        Dim rasNab = If(rashodi.Count = 0, 0D, pocDug + nab), rasOtp = If(rashodi.Count = 0, 0D, pocPot + amort)
+                        Dim krajDug = pocDug + nab - rasNab, krajPot = pocPot + amort - rasOtp
+                        t.Rows.Add(sifra, s("SS_NAZIV"), s("SS_DATUMNAB"), s("SS_NOMGRUPA"), pocDug, pocPot, pocDug - pocPot, nab, rasNab, rasOtp, amort, krajDug, krajPot, krajDug - krajPot)
+                    Next
+                    Dim odgovor As New DataSet("DS_Reports1")
                     odgovor.Tables.Add(t)
                     Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
                 Case "PopulateGridNaloga_Stalna"

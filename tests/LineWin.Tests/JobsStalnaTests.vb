@@ -248,4 +248,32 @@ Public Class JobsStalnaTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub PostedOrdersInquiryListsTheYearsPostedOrdersAndPrintsTheChosenOne()
+        Using f As New MainForm
+            Dim d = Nabavka(f)
+            Nalog(d, "40", d.colSSM_DUGUJE)
+            Assert.Equal(1, Odgovori(DialogResult.OK, Sub() Klik(d.btnKnjizi), Sub(k) Klik(k.btnKnjizi)))
+            d.Close()
+            Dim u = Pokreni(Of GK_SS_UpitnaNalozi)(f, f.rpSiS, f.btnSSNalozi)
+            Assert.Equal(5, u.myPosiljalac)
+            Assert.True(SacekajDok(Function() u.GView.RowCount = 1))
+            Assert.Equal("40", CStr(u.GView.GetRowCellValue(0, u.colGKM_VN)))
+            Assert.Equal("000001", CStr(u.GView.GetRowCellValue(0, u.colGKM_NALOG)))
+            Assert.Equal("Stalna sredstva", CStr(u.GView.GetRowCellValue(0, u.colVN_NAZIV)))
+            ' The mistake: print with no order chosen.
+            u.GView.ClearSelection()
+            Assert.Equal(1, Odgovori(DialogResult.OK, Sub() Klik(u.btnPrint)))
+            u.GView.SelectRow(0)
+            Dim prije = Application.OpenForms.Count
+            Klik(u.btnPrint)
+            Assert.Equal(prije + 1, Application.OpenForms.Count)
+            Application.OpenForms.Cast(Of Form)().Last().Close()
+            u.Close()
+        End Using
+        Using r As New GKNaloziReport("'40-000001-" & Today.Year & "'", 5)
+            Assert.Equal(1800D, CType(r.DataSource, DataTable).Rows.Cast(Of DataRow)().Sum(Function(x) CDec(x("SSM_DUGUJE"))))
+        End Using
+    End Sub
+
 End Class
