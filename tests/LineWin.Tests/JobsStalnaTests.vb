@@ -276,4 +276,34 @@ Public Class JobsStalnaTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub RecapitulationGivesEachAssetsOpeningPeriodAndClosingValues()
+        Using f As New MainForm
+            Dim d = Nabavka(f)
+            Assert.Equal(0, Servis(f, d, d.btnAmortizacija, {"100", "101"}, New Date(Today.Year, 1, 1), New Date(Today.Year, 6, 30)))
+            Assert.Equal(0, Servis(f, d, d.btnRashod, {"101"}, Nothing, New Date(Today.Year, 7, 31)))
+            ' The three orders posted, one by one.
+            For Each vn In {"40", "AMOR", "RASS"}
+                Nalog(d, vn, d.colSSM_DUGUJE)
+                Assert.Equal(1, Odgovori(DialogResult.OK, Sub() Klik(d.btnKnjizi), Sub(k) Klik(k.btnKnjizi)))
+            Next
+            d.Close()
+            ' July to December (by document date): the purchase and the depreciation open the period, the write-off is in it.
+            Dim u = Pokreni(Of UpitnaDatumiForm)(f, f.rpSiS, f.btnSSRekapitulacija)
+            Assert.Equal(5, u.myPosiljalac)
+            u.deOdDatum.EditValue = New Date(Today.Year, 7, 1)
+            u.deDoDatum.EditValue = New Date(Today.Year, 12, 31)
+            Dim prije = Application.OpenForms.Count
+            Klik(u.btnPrintaj)
+            Assert.Equal(prije + 1, Application.OpenForms.Count)
+            Application.OpenForms.Cast(Of Form)().Last().Close()
+            u.Close()
+        End Using
+        Using r As New StalnaRekapitulacijaReport("StalnaRekapitulacija", New Date(Today.Year, 7, 1), New Date(Today.Year, 12, 31), 0, False)
+            Dim redovi = CType(r.DataSource, DataTable).Rows.Cast(Of DataRow)().ToDictionary(Function(x) CStr(x("SIFRA")))
+            Assert.Equal({1200D, 120D, 1080D, 0D, 1200D, 120D, 1080D}, {"POC_DUG", "POC_POT", "POC_SAL", "TEK_RAS_NAB", "KRAJ_DUG", "KRAJ_POT", "KRAJ_SAL"}.Select(Function(k) CDec(redovi("100")(k))).ToArray())
+            Assert.Equal({600D, 60D, 540D, 600D, 60D, 0D, 0D}, {"POC_DUG", "POC_POT", "POC_SAL", "TEK_RAS_NAB", "TEK_RAS_OTP", "KRAJ_DUG", "KRAJ_SAL"}.Select(Function(k) CDec(redovi("101")(k))).ToArray())
+        End Using
+    End Sub
+
 End Class
