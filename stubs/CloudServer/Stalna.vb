@@ -4,10 +4,13 @@
 ' NG_KONTOAM the depreciation cost, NG_KONTORAS the write-off cost): the assets for the service jobs with their debit,
 ' credit and balance, the depreciation (by months or days) and write-off journals, the posting of an order (its lines
 ' marked posted and, with the ledger, written to family GKStavke), the deletes of lines and orders, the
-' posted orders of a year, the recapitulation of a period and the assets' tiles (list and print).
+' posted orders of a year, the recapitulation of a period, the assets' tiles (list and print) and the inventories
+' (headers, the items made for a header).
 Partial Public Class Store
 
-    Private Shared ReadOnly StalnaOperacije As String() = {"PopulateGW_Stalna_Servisi", "Amortizacija_Stalna", "AmortizacijaDnevna_Stalna", "Rashod_Stalna", "Knjizi_Stalna", "BrisiNalog_Stalna", "BrisiStavku_Stalna", "PopulateGridPlociceSQL", "StalnaPlocice", "PopulateGridNaloga_Stalna", "StalnaRekapitulacija"}
+    Private Shared ReadOnly StalnaOperacije As String() = {"PopulateGW_Stalna_Servisi", "Amortizacija_Stalna", "AmortizacijaDnevna_Stalna", "Rashod_Stalna", "Knjizi_Stalna", "BrisiNalog_Stalna", "BrisiStavku_Stalna", "PopulateGridPlociceSQL", "StalnaPlocice", "PopulateGridNaloga_Stalna", "StalnaRekapitulacija",
+        "PopulateCBOGodinaSSInventura", "PopulateGRIDZagSSInventura", "PopulateGRIDStaSSInventura", "SS_INV_DajMiSljedeciBrojDokumenta", "SS_INV_DaLiInventuraSaOvimBrojemVecPostoji",
+        "SS_INV_SaveZag", "SS_INV_KreirajSveStavkeZaInventuru", "SS_INV_DeleteZag", "SS_INV_DeleteSta"}
 
     Private Shared Function SSIznos(r As DataRow, kolona As String) As Decimal
         Return If(r.Table.Columns.Contains(kolona) AndAlso Not IsDBNull(r(kolona)), CDec(r(kolona)), 0D)
@@ -21,20 +24,21 @@ Partial Public Class Store
 
     ''' <summary>The answer of one of StalnaOperacije; Nothing for any other operation.</summary>
     Private Function StalnaSredstva(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
-        If op.Contract <> "ICloudGK" OrElse Not StalnaOperacije.Contains(op.Name) Then Return Nothing
+        If Not StalnaOperacije.Contains(op.Name) OrElse (op.Contract <> "ICloudGK" AndAlso Not op.Name.StartsWith("SS_INV_")) Then Return Nothing
         ' The recapitulation names its company FrimaID.
         If ulaz.ContainsKey("FrimaID") Then firma = Convert.ToString(ulaz("FrimaID"))
         SyncLock _lock
-            Dim stavke = Kept(firma, "SSStavke", True)
-            If stavke.Tables.Count = 0 Then
+            ' While no line is kept, an empty table of the lines' columns (not kept).
+            Dim stavke = Kept(firma, "SSStavke", False)
+            Dim linije = If(stavke Is Nothing OrElse stavke.Tables.Count = 0, Nothing, stavke.Tables(0))
+            If linije Is Nothing Then
                 Dim t As New DataTable("tblSSMaster")
                 For Each k In {"SSM_ID:Int32", "SSM_VN", "SSM_NALOG", "SSM_DATNALOG:DateTime", "SSM_GODINA:Int16", "SSM_SIFRA", "SSM_PROTUKONTO", "SSM_OPIS", "SSM_DOK", "SSM_DATDOK:DateTime", "SSM_DUGUJE:Decimal", "SSM_POTRAZUJE:Decimal", "SSM_SALDO:Decimal", "SSM_KNJIZENO:Boolean"}
                     Dim d = k.Split(":"c)
                     t.Columns.Add(d(0), If(d.Length > 1, Type.GetType("System." & d(1)), GetType(String)))
                 Next
-                stavke.Tables.Add(t)
+                linije = t
             End If
-            Dim linije = stavke.Tables(0)
             Dim sredstva = SSRedovi(firma, "Stalna")
             Dim grupe = SSRedovi(firma, "NomGrupe")
             Dim grupa = Function(sifra As String) As DataRow
@@ -61,6 +65,9 @@ Partial Public Class Store
                     Dim odgovor As New DataSet("Servisi")
                     odgovor.Tables.Add(t)
                     Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
+                Case "PopulateCBOGodinaSSInventura", "PopulateGRIDZagSSInventura", "PopulateGRIDStaSSInventura", "SS_INV_DajMiSljedeciBrojDokumenta",
+                     "SS_INV_DaLiInventuraSaOvimBrojemVecPostoji", "SS_INV_SaveZag", "SS_INV_KreirajSveStavkeZaInventuru", "SS_INV_DeleteZag", "SS_INV_DeleteSta"
+                    Return Inventura(op, firma, ulaz, sredstva, linije)
                 Case "StalnaRekapitulacija"
                     ' Each asset's posted lines by document date (isDatNalog 1: by order date): before the period (POC), in it
                     ' (TEK: purchases, depreciation, and a write-off's purchase value and what was written off of it before),
@@ -191,6 +198,91 @@ Partial Public Class Store
                     Return New Dictionary(Of String, Object) From {{"", brisati.Count > 0}, {"sMessage", ""}}
             End Select
         End SyncLock
+    End Function
+
+    ''' <summary>
+    ''' The assets' inventories (family SSInventura: headers IZ_*, items IS_*): the journal (Godina 0) holds the unposted
+    ''' headers; a new header's number is one more than the year's count; a number already used in the year is reported
+    ''' (1); the items made for a header are the assets not written off by its date (balance of the journal's lines up
+    ''' to then; an asset with no lines counts), each unchecked (status 0) in its unit.
+    ''' </summary>
+    Private Function Inventura(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object), sredstva As DataRow(), linije As DataTable) As Dictionary(Of String, Object)
+        Dim ds = Kept(firma, "SSInventura", True)
+        If ds.Tables.Count = 0 Then
+            Dim z = ds.Tables.Add("tblSSInvZag")
+            z.Columns.Add("IZ_ID", GetType(Integer)) : z.Columns.Add("IZ_DOK") : z.Columns.Add("IZ_DATDOK", GetType(Date)) : z.Columns.Add("IZ_NAPOMENA") : z.Columns.Add("IZ_KNJIZENO", GetType(Boolean))
+            Dim st = ds.Tables.Add("tblSSInvSta")
+            st.Columns.Add("IS_ID", GetType(Integer)) : st.Columns.Add("IZ_ID", GetType(Integer)) : st.Columns.Add("IS_SIFRA") : st.Columns.Add("IS_STATUS", GetType(Short))
+            st.Columns.Add("IS_NAPOMENA") : st.Columns.Add("IS_OBRJED") : st.Columns.Add("IS_RASHOD", GetType(Short))
+        End If
+        Dim zag = ds.Tables("tblSSInvZag"), sta = ds.Tables("tblSSInvSta")
+        Dim odgovor = Function(t As DataTable) As Dictionary(Of String, Object)
+                          Dim d As New DataSet("Inventura")
+                          d.Tables.Add(t)
+                          Return New Dictionary(Of String, Object) From {{"", d}, {"sMessage", ""}}
+                      End Function
+        Select Case op.Name
+            Case "PopulateCBOGodinaSSInventura"
+                Dim t As New DataTable("Godine")
+                t.Columns.Add("DD") : t.Columns.Add("Naziv")
+                For Each g In zag.Rows.Cast(Of DataRow)().Where(Function(x) True.Equals(x("IZ_KNJIZENO"))).Select(Function(x) CDate(x("IZ_DATDOK")).Year).Distinct()
+                    t.Rows.Add(CStr(g), CStr(g))
+                Next
+                Return odgovor(t)
+            Case "PopulateGRIDZagSSInventura"
+                Dim godina = CInt(Val(ulaz("Godina")))
+                Dim t = zag.Clone()
+                For Each r In zag.Rows.Cast(Of DataRow)().Where(Function(x) If(godina = 0, Not True.Equals(x("IZ_KNJIZENO")), True.Equals(x("IZ_KNJIZENO")) AndAlso CDate(x("IZ_DATDOK")).Year = godina))
+                    t.ImportRow(r)
+                Next
+                Return odgovor(t)
+            Case "PopulateGRIDStaSSInventura"
+                Dim t = sta.Clone()
+                t.Columns.Add("SS_NAZIV") : t.Columns.Add("STATUS") : t.Columns.Add("RASHOD")
+                For Each r In sta.Rows.Cast(Of DataRow)().Where(Function(x) CInt(x("IZ_ID")) = CInt(ulaz("ZagID")))
+                    t.ImportRow(r)
+                    Dim s = sredstva.FirstOrDefault(Function(x) Convert.ToString(x("SS_SIFRA")) = Convert.ToString(r("IS_SIFRA")))
+                    If s IsNot Nothing Then t.Rows(t.Rows.Count - 1)("SS_NAZIV") = s("SS_NAZIV")
+                Next
+                Return odgovor(t)
+            Case "SS_INV_DajMiSljedeciBrojDokumenta"
+                Return New Dictionary(Of String, Object) From {{"", CStr(zag.Rows.Cast(Of DataRow)().Count(Function(x) CDate(x("IZ_DATDOK")).Year = CInt(ulaz("Godina"))) + 1)}}
+            Case "SS_INV_DaLiInventuraSaOvimBrojemVecPostoji"
+                Dim ima = zag.Rows.Cast(Of DataRow)().Any(Function(x) CInt(x("IZ_ID")) <> CInt(ulaz("ZagID")) AndAlso Convert.ToString(x("IZ_DOK")) = Convert.ToString(ulaz("Dok")) AndAlso CDate(x("IZ_DATDOK")).Year = CInt(ulaz("Godina")))
+                Return New Dictionary(Of String, Object) From {{"", If(ima, 1, 0)}, {"sMessage", ""}}
+            Case "SS_INV_SaveZag"
+                Dim id = CInt(ulaz("ZagID_Minus1New"))
+                Dim r = zag.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) CInt(x("IZ_ID")) = id)
+                If r Is Nothing Then
+                    id = zag.Rows.Cast(Of DataRow)().Select(Function(x) CInt(x("IZ_ID"))).DefaultIfEmpty(0).Max() + 1
+                    r = zag.Rows.Add(id, Nothing, Nothing, Nothing, False)
+                End If
+                r("IZ_DOK") = ulaz("Dok") : r("IZ_DATDOK") = ulaz("DatDok") : r("IZ_NAPOMENA") = ulaz("Napomena")
+                Return New Dictionary(Of String, Object) From {{"", id}}
+            Case "SS_INV_KreirajSveStavkeZaInventuru"
+                Dim zagId = CInt(ulaz("ZagID")), datum = CDate(ulaz("Datum")).Date
+                Dim id = sta.Rows.Cast(Of DataRow)().Select(Function(x) CInt(x("IS_ID"))).DefaultIfEmpty(0).Max()
+                For Each s In sredstva
+                    Dim sifra = Convert.ToString(s("SS_SIFRA"))
+                    Dim njegove = linije.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("SSM_SIFRA")) = sifra AndAlso CDate(x("SSM_DATNALOG")).Date <= datum).ToList()
+                    If njegove.Count > 0 AndAlso njegove.Sum(Function(x) SSIznos(x, "SSM_DUGUJE") - SSIznos(x, "SSM_POTRAZUJE")) <= 0 Then Continue For
+                    If sta.Select("IZ_ID = " & zagId & " AND IS_SIFRA = '" & sifra.Replace("'", "''") & "'").Length > 0 Then Continue For
+                    id += 1
+                    sta.Rows.Add(id, zagId, sifra, 0S, DBNull.Value, s("SS_OBRJED"), 0S)
+                Next
+                Return New Dictionary(Of String, Object) From {{"sMessage", ""}}
+            Case "SS_INV_DeleteZag"
+                For Each r In sta.Rows.Cast(Of DataRow)().Where(Function(x) CInt(x("IZ_ID")) = CInt(ulaz("ZagID"))).Concat(zag.Rows.Cast(Of DataRow)().Where(Function(x) CInt(x("IZ_ID")) = CInt(ulaz("ZagID")))).ToList()
+                    r.Table.Rows.Remove(r)
+                Next
+                Return New Dictionary(Of String, Object) From {{"sMessage", ""}}
+            Case Else
+                ' SS_INV_DeleteSta
+                For Each r In sta.Rows.Cast(Of DataRow)().Where(Function(x) CInt(x("IS_ID")) = CInt(ulaz("StaID"))).ToList()
+                    sta.Rows.Remove(r)
+                Next
+                Return New Dictionary(Of String, Object) From {{"sMessage", ""}}
+        End Select
     End Function
 
 End Class

@@ -306,4 +306,38 @@ Public Class JobsStalnaTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub InventoryHeaderGetsAnItemForEachAssetAndRefusesAnEmptyOrUsedNumber()
+        Sredstva()
+        Assert.True(SacekajDok(Function() classSSSifrarnik.PopulateGridPlociceSQL().Rows.Count = 2))
+        Using f As New MainForm
+            Dim inv = Pokreni(Of SSInventura)(f, f.rpSiS, f.SSInvetura)
+            Assert.Equal(0, inv.GVZag.RowCount)
+            Dim novo = Function() As SSInventuraZag
+                           Klik(inv.btnNovoZaglavlje)
+                           Dim z = Application.OpenForms.OfType(Of SSInventuraZag)().Single()
+                           Assert.True(SacekajDok(Function() z.txtBroj.Text <> ""))
+                           Return z
+                       End Function
+            ' The mistake: the number left empty.
+            Dim zag = novo()
+            Assert.Equal("1", zag.txtBroj.Text)
+            zag.txtBroj.Text = ""
+            Assert.Equal(1, Odgovori(DialogResult.OK, Sub() Klik(zag.btnSnimi)))
+            zag.txtBroj.Text = "INV-1"
+            zag.txtNapomena.Text = "Godisnji popis"
+            Assert.Equal(0, Odgovori(DialogResult.OK, Sub() Klik(zag.btnSnimi)))
+            Assert.True(SacekajDok(Function() inv.GVZag.RowCount = 1 AndAlso inv.GVSta.RowCount = 2))
+            Assert.Equal("INV-1", CStr(inv.GVZag.GetRowCellValue(0, inv.colIZ_DOK)))
+            Assert.Equal({"100|Laptop", "101|Printer"}, {0, 1}.Select(Function(i) CStr(inv.GVSta.GetRowCellValue(i, inv.colIS_SIFRA)) & "|" & CStr(inv.GVSta.GetRowCellValue(i, inv.colSS_NAZIV))).OrderBy(Function(x) x))
+            ' The same number again in the year is refused.
+            zag = novo()
+            zag.txtBroj.Text = "INV-1"
+            Assert.Equal(1, Odgovori(DialogResult.OK, Sub() Klik(zag.btnSnimi)))
+            zag.Close()
+            Assert.Equal(1, inv.GVZag.RowCount)
+            inv.Close()
+        End Using
+    End Sub
+
 End Class
