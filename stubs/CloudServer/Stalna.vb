@@ -5,7 +5,7 @@
 ' credit and balance, the depreciation (by months or days) and write-off journals, the posting of an order (its lines
 ' marked posted and, with the ledger, written to family GKStavke), the deletes of lines and orders, the
 ' posted orders of a year, the recapitulation of a period, the assets' tiles (list and print) and the inventories
-' (headers, the items made for a header).
+' (headers, the items made for a header); and the volunteers' items, made from their header and the workers.
 Partial Public Class Store
 
     Private Shared ReadOnly StalnaOperacije As String() = {"PopulateGW_Stalna_Servisi", "Amortizacija_Stalna", "AmortizacijaDnevna_Stalna", "Rashod_Stalna", "Knjizi_Stalna", "BrisiNalog_Stalna", "BrisiStavku_Stalna", "PopulateGridPlociceSQL", "StalnaPlocice", "PopulateGridNaloga_Stalna", "StalnaRekapitulacija",
@@ -24,6 +24,7 @@ Partial Public Class Store
 
     ''' <summary>The answer of one of StalnaOperacije; Nothing for any other operation.</summary>
     Private Function StalnaSredstva(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        If op.Name = "VOL_PopulateGridSta" Then VolonterskeStavke(firma, ulaz) : Return Nothing
         If Not StalnaOperacije.Contains(op.Name) OrElse (op.Contract <> "ICloudGK" AndAlso Not op.Name.StartsWith("SS_INV_")) Then Return Nothing
         ' The recapitulation names its company FrimaID.
         If ulaz.ContainsKey("FrimaID") Then firma = Convert.ToString(ulaz("FrimaID"))
@@ -284,5 +285,29 @@ Partial Public Class Store
                 Return New Dictionary(Of String, Object) From {{"sMessage", ""}}
         End Select
     End Function
+
+    ' The volunteers' headers whose items were made (company|header id): a header's items are made once, at its first read.
+    Private ReadOnly _volonterskiObracuni As New HashSet(Of String)
+
+    ''' <summary>
+    ''' The items of a volunteers' header (VOL_PopulateGridSta), made at its first read from the header and the workers
+    ''' (partners of type 256): each worker gets the header's base, unemployment rate and its amount (base x rate / 100),
+    ''' pension, meal and transport amounts. Kept in family VOLSta, which then answers the read.
+    ''' </summary>
+    Private Sub VolonterskeStavke(firma As String, ulaz As Dictionary(Of String, Object))
+        SyncLock _lock
+            Dim zagId = CInt(ulaz("ZagID"))
+            If Not _volonterskiObracuni.Add(firma & "|" & zagId) Then Exit Sub
+            Dim zag = SSRedovi(firma, "VOLZag").FirstOrDefault(Function(x) Convert.ToString(x("VZ_ID")) = CStr(zagId))
+            If zag Is Nothing Then Exit Sub
+            Dim sta = Kept(firma, "VOLSta", True).Tables(0)
+            Dim id = sta.Rows.Cast(Of DataRow)().Select(Function(x) CInt(x("VS_ID"))).DefaultIfEmpty(0).Max()
+            For Each p In SSRedovi(firma, "Partneri").Where(Function(x) Convert.ToString(x("P_TIP")) = "256")
+                id += 1
+                Dim osnovica = SSIznos(zag, "VZ_OSNOVICA"), posto = SSIznos(zag, "VZ_NEZ_POSTO")
+                sta.Rows.Add(id, zagId, p("P_SIFRA"), osnovica, posto, Math.Round(osnovica * posto / 100D, 2), SSIznos(zag, "VZ_PIO_IZNOS"), SSIznos(zag, "VZ_TO"), SSIznos(zag, "VZ_PR"), p("P_NAZIV"))
+            Next
+        End SyncLock
+    End Sub
 
 End Class

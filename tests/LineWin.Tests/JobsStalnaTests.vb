@@ -340,4 +340,71 @@ Public Class JobsStalnaTests
         End Using
     End Sub
 
+    ''' <summary>A worker (partner type 256) saved through the partner list's own service-client save and read back into the cache.</summary>
+    Private Shared Sub Radnik(ByVal sifra As String, ByVal naziv As String)
+        classPartneri.QueuePartneri(1)
+        Dim p = classPartneri.cachePartneri.NewRow
+        p("P_SIFRA") = sifra : p("P_NAZIV") = naziv : p("P_TIP") = 256 : p("P_Aktivno") = 1
+        Dim cp As New classPartneri()
+        cp.SnimiAsync(True, p)
+        Assert.True(SacekajDok(Function()
+                                   classPartneri.QueuePartneri(1)
+                                   Return classPartneri.cachePartneri.Rows.Find(sifra) IsNot Nothing
+                               End Function))
+    End Sub
+
+    ''' <summary>The volunteers' screen, loaded, with the items of the header of the month shown.</summary>
+    Private Shared Function Volonteri(ByVal f As MainForm, ByVal mjesec As Integer) As VolonteriForm
+        Dim v = Pokreni(Of VolonteriForm)(f, f.rpPLACE, f.btnVOLObracun)
+        v.GVZag.FocusedRowHandle = v.GVZag.LocateByValue(0, v.colVZ_MJESEC, mjesec)
+        Return v
+    End Function
+
+    ''' <summary>The shown items by worker: base and unemployment amount.</summary>
+    Private Shared Function Stavke(ByVal v As VolonteriForm) As Dictionary(Of String, Decimal())
+        Return Enumerable.Range(0, v.GVSta.RowCount).ToDictionary(Function(i) CStr(v.GVSta.GetRowCellValue(i, v.colVS_RADNIKID)),
+                                                                  Function(i) New Decimal() {CDec(v.GVSta.GetRowCellValue(i, v.colVS_OSNOVICA)), CDec(v.GVSta.GetRowCellValue(i, v.colVS_NEZ_IZNOS))})
+    End Function
+
+    <Fact>
+    Public Sub VolunteersHeaderGetsAnItemForEachWorkerThatIsEditedAndDeleted()
+        Radnik("W1", "Ana Anic")
+        Radnik("W2", "Bojan Bojic")
+        ' The header of March through the screen's own service-client save (the screen's header panel saves only in a
+        ' shown main window: its Visible is read): base 400, unemployment 0.5 %, pension 30, meal 10, transport 5.
+        Dim zagId = classVOL.SnimiZag(-1, 2026, 803, 400D, 0.5D, 30D, "", "", "", "", 10D, 5D, "", "", "", "")
+        Assert.True(zagId > 0)
+        Using f As New MainForm
+            Dim v = Volonteri(f, 803)
+            ' One item per worker, from the header: base 400, unemployment 0.5 % = 2.
+            Assert.True(SacekajDok(Function() v.GVSta.RowCount = 2))
+            Dim s = Stavke(v)
+            Assert.Equal({"W1", "W2"}, s.Keys.OrderBy(Function(x) x).ToArray())
+            Assert.All(s.Values, Sub(x) Assert.Equal({400D, 2D}, x))
+            Assert.Equal("Bojan Bojic", CStr(v.GVSta.GetRowCellValue(v.GVSta.LocateByValue(0, v.colVS_RADNIKID, "W2"), v.colRADNIK)))
+            ' The edit of W2's item reads it; saved (base 450, unemployment 2.25) through the screen's own save.
+            v.GVSta.FocusedRowHandle = v.GVSta.LocateByValue(0, v.colVS_RADNIKID, "W2")
+            Klik(v.btnIzmjeniStavku)
+            Assert.Equal(400D, CDec(v.ceOsnovica2.EditValue))
+            Assert.Equal("Bojan Bojic", v.pnlSta.Text)
+            classVOL.SnimiSta(CInt(v.GVSta.GetFocusedRowCellValue(v.colVS_ID)), zagId, "W2", 450D, 0.5D, 2.25D, 30D, 10D, 5D)
+            v.Close()
+            v = Volonteri(f, 803)
+            Assert.True(SacekajDok(Function() v.GVSta.RowCount = 2))
+            Assert.Equal({450D, 2.25D}, Stavke(v)("W2"))
+            Assert.Equal({400D, 2D}, Stavke(v)("W1"))
+            ' The delete of W1's item (Delete in the items: No keeps it, Yes removes it), also after reopening.
+            v.GVSta.FocusedRowHandle = v.GVSta.LocateByValue(0, v.colVS_RADNIKID, "W1")
+            Assert.Equal(1, Odgovori(DialogResult.No, Sub() Tipka(v.GVSta, Keys.Delete)))
+            Assert.Equal(2, v.GVSta.RowCount)
+            Assert.Equal(1, Odgovori(DialogResult.Yes, Sub() Tipka(v.GVSta, Keys.Delete)))
+            Assert.Equal(1, v.GVSta.RowCount)
+            v.Close()
+            v = Volonteri(f, 803)
+            Assert.True(SacekajDok(Function() v.GVSta.RowCount = 1))
+            Assert.Equal({"W2"}, Stavke(v).Keys.ToArray())
+            v.Close()
+        End Using
+    End Sub
+
 End Class
