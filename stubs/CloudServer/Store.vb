@@ -134,7 +134,7 @@ Partial Public Class Store
         If firma Is Nothing Then firma = ""
         ' A read of a family's zipped bytes (Materijal_PopulateGrid_Byte) reads the family (Materijal), unless the bytes' own family is kept.
         If porodica.EndsWith("_Byte", StringComparison.OrdinalIgnoreCase) AndAlso Kept(firma, porodica, False) Is Nothing Then porodica = porodica.Substring(0, porodica.Length - 5)
-        ' The fixed-asset journal's computed answers: service jobs, depreciation, write-off, posting, deletes (Stalna.vb).
+        ' The fixed assets' computed answers (journal jobs, inquiries, inventories) and the volunteers' items (Stalna.vb).
         Dim stalna = StalnaSredstva(op, firma, ulaz) : If stalna IsNot Nothing Then Return stalna
         ' The fixed-asset journal's lines (CloudGK SnimiStavku_Stalna ...) are kept apart from the asset list (family
         ' Stalna), as the ledger's under GKStavke; its orders, next order number and print come from them (SSDnevnik.vb).
