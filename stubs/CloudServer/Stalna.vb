@@ -1,0 +1,313 @@
+' Stand-in cloud server: the fixed-asset journal's computed answers (CloudGK), worked out from the journal's kept lines
+' (family SSStavke, SSDnevnik.vb), the asset list (family Stalna: SS_NOMGRUPA, SS_OBRJED) and the nomenclature groups
+' (family NomGrupe: NG_POSTOTAK the yearly rate, NG_KONTO the asset's account, NG_KONTOISP its value correction,
+' NG_KONTOAM the depreciation cost, NG_KONTORAS the write-off cost): the assets for the service jobs with their debit,
+' credit and balance, the depreciation (by months or days) and write-off journals, the posting of an order (its lines
+' marked posted and, with the ledger, written to family GKStavke), the deletes of lines and orders, the
+' posted orders of a year, the recapitulation of a period, the assets' tiles (list and print) and the inventories
+' (headers, the items made for a header); and the volunteers' items, made from their header and the workers.
+Partial Public Class Store
+
+    Private Shared ReadOnly StalnaOperacije As String() = {"PopulateGW_Stalna_Servisi", "Amortizacija_Stalna", "AmortizacijaDnevna_Stalna", "Rashod_Stalna", "Knjizi_Stalna", "BrisiNalog_Stalna", "BrisiStavku_Stalna", "PopulateGridPlociceSQL", "StalnaPlocice", "PopulateGridNaloga_Stalna", "StalnaRekapitulacija",
+        "PopulateCBOGodinaSSInventura", "PopulateGRIDZagSSInventura", "PopulateGRIDStaSSInventura", "SS_INV_DajMiSljedeciBrojDokumenta", "SS_INV_DaLiInventuraSaOvimBrojemVecPostoji",
+        "SS_INV_SaveZag", "SS_INV_KreirajSveStavkeZaInventuru", "SS_INV_DeleteZag", "SS_INV_DeleteSta"}
+
+    Private Shared Function SSIznos(r As DataRow, kolona As String) As Decimal
+        Return If(r.Table.Columns.Contains(kolona) AndAlso Not IsDBNull(r(kolona)), CDec(r(kolona)), 0D)
+    End Function
+
+    ''' <summary>A kept family's first table's rows (none when nothing is kept).</summary>
+    Private Function SSRedovi(firma As String, porodica As String) As DataRow()
+        Dim ds = Kept(firma, porodica, False)
+        Return If(ds Is Nothing OrElse ds.Tables.Count = 0, New DataRow() {}, ds.Tables(0).Rows.Cast(Of DataRow)().ToArray())
+    End Function
+
+    ''' <summary>The answer of one of StalnaOperacije; Nothing for any other operation.</summary>
+    Private Function StalnaSredstva(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        If op.Name = "VOL_PopulateGridSta" Then VolonterskeStavke(firma, ulaz) : Return Nothing
+        If Not StalnaOperacije.Contains(op.Name) OrElse (op.Contract <> "ICloudGK" AndAlso Not op.Name.StartsWith("SS_INV_")) Then Return Nothing
+        ' The recapitulation names its company FrimaID.
+        If ulaz.ContainsKey("FrimaID") Then firma = Convert.ToString(ulaz("FrimaID"))
+        SyncLock _lock
+            ' While no line is kept, an empty table of the lines' columns (not kept).
+            Dim stavke = Kept(firma, "SSStavke", False)
+            Dim linije = If(stavke Is Nothing OrElse stavke.Tables.Count = 0, Nothing, stavke.Tables(0))
+            If linije Is Nothing Then
+                Dim t As New DataTable("tblSSMaster")
+                For Each k In {"SSM_ID:Int32", "SSM_VN", "SSM_NALOG", "SSM_DATNALOG:DateTime", "SSM_GODINA:Int16", "SSM_SIFRA", "SSM_PROTUKONTO", "SSM_OPIS", "SSM_DOK", "SSM_DATDOK:DateTime", "SSM_DUGUJE:Decimal", "SSM_POTRAZUJE:Decimal", "SSM_SALDO:Decimal", "SSM_KNJIZENO:Boolean"}
+                    Dim d = k.Split(":"c)
+                    t.Columns.Add(d(0), If(d.Length > 1, Type.GetType("System." & d(1)), GetType(String)))
+                Next
+                linije = t
+            End If
+            Dim sredstva = SSRedovi(firma, "Stalna")
+            Dim grupe = SSRedovi(firma, "NomGrupe")
+            Dim grupa = Function(sifra As String) As DataRow
+                            Dim s = sredstva.FirstOrDefault(Function(x) Convert.ToString(x("SS_SIFRA")) = sifra)
+                            If s Is Nothing Then Return Nothing
+                            Return grupe.FirstOrDefault(Function(g) Convert.ToString(g("NG_GRUPA")) = Convert.ToString(s("SS_NOMGRUPA")))
+                        End Function
+            Dim saldo = Function(sifra As String) linije.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("SSM_SIFRA")) = sifra).Sum(Function(x) SSIznos(x, "SSM_DUGUJE") - SSIznos(x, "SSM_POTRAZUJE"))
+            Select Case op.Name
+                Case "PopulateGW_Stalna_Servisi"
+                    ' Each asset with its journal's debit, credit and balance; those with nothing left are not offered.
+                    Dim t As New DataTable("Servisi")
+                    t.Columns.Add("SS_SIFRA") : t.Columns.Add("SS_NAZIV") : t.Columns.Add("SS_DATUMNAB", GetType(Date)) : t.Columns.Add("OJ_NAZIV") : t.Columns.Add("SS_NOMGRUPA")
+                    t.Columns.Add("DUG", GetType(Decimal)) : t.Columns.Add("POT", GetType(Decimal)) : t.Columns.Add("SAL", GetType(Decimal))
+                    Dim jedinice = SSRedovi(firma, "ObrJed")
+                    For Each s In sredstva
+                        Dim sifra = Convert.ToString(s("SS_SIFRA"))
+                        Dim njegove = linije.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("SSM_SIFRA")) = sifra).ToList()
+                        Dim dug = njegove.Sum(Function(x) SSIznos(x, "SSM_DUGUJE")), pot = njegove.Sum(Function(x) SSIznos(x, "SSM_POTRAZUJE"))
+                        If dug - pot <= 0 Then Continue For
+                        Dim oj = jedinice.FirstOrDefault(Function(j) Convert.ToString(j("OJ_ID")) = Convert.ToString(s("SS_OBRJED")))
+                        t.Rows.Add(sifra, s("SS_NAZIV"), s("SS_DATUMNAB"), If(oj Is Nothing, DBNull.Value, oj("OJ_NAZIV")), s("SS_NOMGRUPA"), dug, pot, dug - pot)
+                    Next
+                    Dim odgovor As New DataSet("Servisi")
+                    odgovor.Tables.Add(t)
+                    Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
+                Case "PopulateCBOGodinaSSInventura", "PopulateGRIDZagSSInventura", "PopulateGRIDStaSSInventura", "SS_INV_DajMiSljedeciBrojDokumenta",
+                     "SS_INV_DaLiInventuraSaOvimBrojemVecPostoji", "SS_INV_SaveZag", "SS_INV_KreirajSveStavkeZaInventuru", "SS_INV_DeleteZag", "SS_INV_DeleteSta"
+                    Return Inventura(op, firma, ulaz, sredstva, linije)
+                Case "StalnaRekapitulacija"
+                    ' Each asset's posted lines by document date (isDatNalog 1: by order date): before the period (POC), in it
+                    ' (TEK: purchases, depreciation, and a write-off's purchase value and what was written off of it before),
+                    ' and at its end (KRAJ).
+                    Dim odDat = CDate(ulaz("OdDat")).Date, doDat = CDate(ulaz("DoDat")).Date
+                    Dim datum = If(CInt(ulaz("isDatNalog")) = 1, "SSM_DATNALOG", "SSM_DATDOK")
+                    Dim t As New DataTable("DTStalnaRekapitulacija")
+                    t.Columns.Add("SIFRA") : t.Columns.Add("NAZIV") : t.Columns.Add("DATUM", GetType(Date)) : t.Columns.Add("GRUPA")
+                    For Each k In {"POC_DUG", "POC_POT", "POC_SAL", "TEK_NAB", "TEK_RAS_NAB", "TEK_RAS_OTP", "TEK_AMORT", "KRAJ_DUG", "KRAJ_POT", "KRAJ_SAL"}
+                        t.Columns.Add(k, GetType(Decimal))
+                    Next
+                    For Each s In sredstva
+                        Dim sifra = Convert.ToString(s("SS_SIFRA"))
+                        Dim njegove = linije.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("SSM_SIFRA")) = sifra AndAlso True.Equals(x("SSM_KNJIZENO")) AndAlso Not IsDBNull(x(datum)) AndAlso CDate(x(datum)).Date <= doDat).ToList()
+                        If njegove.Count = 0 Then Continue For
+                        Dim prije = njegove.Where(Function(x) CDate(x(datum)).Date < odDat).ToList(), u = njegove.Except(prije).ToList()
+                        Dim pocDug = prije.Sum(Function(x) SSIznos(x, "SSM_DUGUJE")), pocPot = prije.Sum(Function(x) SSIznos(x, "SSM_POTRAZUJE"))
+                        Dim rashodi = u.Where(Function(x) Convert.ToString(x("SSM_VN")) = "RASS").ToList()
+                        Dim nab = u.Except(rashodi).Where(Function(x) Convert.ToString(x("SSM_VN")) <> "AMOR").Sum(Function(x) SSIznos(x, "SSM_DUGUJE"))
+                        Dim amort = u.Where(Function(x) Convert.ToString(x("SSM_VN")) = "AMOR").Sum(Function(x) SSIznos(x, "SSM_POTRAZUJE"))
+                        Dim rasNab = If(rashodi.Count = 0, 0D, pocDug + nab), rasOtp = If(rashodi.Count = 0, 0D, pocPot + amort)
+                        Dim krajDug = pocDug + nab - rasNab, krajPot = pocPot + amort - rasOtp
+                        t.Rows.Add(sifra, s("SS_NAZIV"), s("SS_DATUMNAB"), s("SS_NOMGRUPA"), pocDug, pocPot, pocDug - pocPot, nab, rasNab, rasOtp, amort, krajDug, krajPot, krajDug - krajPot)
+                    Next
+                    Dim odgovor As New DataSet("DS_Reports1")
+                    odgovor.Tables.Add(t)
+                    Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
+                Case "PopulateGridNaloga_Stalna"
+                    ' The posted orders of the period's year (Period: " AND YEAR(GKM_DATNALOG) = 2026"), with their kind's name.
+                    Dim godina = CInt(Val(Text.RegularExpressions.Regex.Match(Convert.ToString(ulaz("Period")), "\d{4}").Value))
+                    Dim vrste = SSRedovi(firma, "VrsteNaloga")
+                    Dim t As New DataTable("Nalozi")
+                    t.Columns.Add("VN") : t.Columns.Add("NALOG") : t.Columns.Add("DATNALOG", GetType(Date)) : t.Columns.Add("GODINA", GetType(Short)) : t.Columns.Add("VN_NAZIV")
+                    For Each r In linije.Rows.Cast(Of DataRow)().Where(Function(x) True.Equals(x("SSM_KNJIZENO")) AndAlso CDate(x("SSM_DATNALOG")).Year = godina)
+                        If t.Select("VN = '" & Convert.ToString(r("SSM_VN")).Replace("'", "''") & "' AND NALOG = '" & Convert.ToString(r("SSM_NALOG")).Replace("'", "''") & "'").Length > 0 Then Continue For
+                        Dim v = vrste.FirstOrDefault(Function(x) Convert.ToString(x("VN")) = Convert.ToString(r("SSM_VN")))
+                        t.Rows.Add(r("SSM_VN"), r("SSM_NALOG"), r("SSM_DATNALOG"), godina, If(v Is Nothing, DBNull.Value, v("VN_NAZIV")))
+                    Next
+                    Dim odgovor As New DataSet("Nalozi")
+                    odgovor.Tables.Add(t)
+                    Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
+                Case "PopulateGridPlociceSQL", "StalnaPlocice"
+                    ' The assets' tiles: each asset with its group's and unit's names (the tiles' print: F1 code, F2 name, F3 group,
+                    ' F4 unit, NAPOMENA the note). The print's list of codes comes encrypted: it is not read, all assets are given.
+                    Dim ploce = op.Name = "StalnaPlocice"
+                    Dim t As New DataTable(If(ploce, "DTFIELED5", "Plocice"))
+                    For Each k In If(ploce, {"F1", "F2", "F3", "F4", "F5", "NAPOMENA"}, {"SS_SIFRA", "SS_NAZIV", "SS_DATUMNAB", "SS_NOMGRUPA", "NG_NAZIV", "OBRJED", "SS_TEXT"})
+                        t.Columns.Add(k, If(k = "SS_DATUMNAB", GetType(Date), GetType(String)))
+                    Next
+                    Dim jedinice = SSRedovi(firma, "ObrJed")
+                    For Each s In sredstva
+                        Dim g = grupa(Convert.ToString(s("SS_SIFRA")))
+                        Dim oj = jedinice.FirstOrDefault(Function(j) Convert.ToString(j("OJ_ID")) = Convert.ToString(s("SS_OBRJED")))
+                        Dim ng = If(g Is Nothing, DBNull.Value, g("NG_NAZIV")), ojNaziv = If(oj Is Nothing, DBNull.Value, oj("OJ_NAZIV"))
+                        If ploce Then t.Rows.Add(s("SS_SIFRA"), s("SS_NAZIV"), ng, ojNaziv, DBNull.Value, s("SS_TEXT")) Else t.Rows.Add(s("SS_SIFRA"), s("SS_NAZIV"), s("SS_DATUMNAB"), s("SS_NOMGRUPA"), ng, ojNaziv, s("SS_TEXT"))
+                    Next
+                    Dim odgovor As New DataSet("DS_Reports1")
+                    odgovor.Tables.Add(t)
+                    Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
+                Case "Amortizacija_Stalna", "AmortizacijaDnevna_Stalna", "Rashod_Stalna"
+                    ' One credit line per listed asset ('A','B'): depreciation is the purchase debit at the group's yearly rate for
+                    ' the months (or days) of the period, no more than the balance; a write-off credits the whole balance.
+                    Dim rashod = op.Name = "Rashod_Stalna"
+                    Dim vn = If(rashod, "RASS", "AMOR")
+                    Dim doDat = CDate(ulaz("DoDat"))
+                    Dim broj = linije.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("SSM_VN")) = vn AndAlso CDate(x("SSM_DATNALOG")).Year = doDat.Year).Select(Function(x) CInt(Val(x("SSM_NALOG")))).DefaultIfEmpty(0).Max() + 1
+                    Dim nalog = broj.ToString("000000")
+                    Dim id = linije.Rows.Cast(Of DataRow)().Select(Function(x) SSIznos(x, "SSM_ID")).DefaultIfEmpty(0D).Max()
+                    Dim opis = Convert.ToString(ulaz("Opis"))
+                    For Each sifra In Convert.ToString(ulaz(If(rashod, "NizKandidata", "xNizKandidata"))).Split(","c).Select(Function(x) x.Trim().Trim("'"c)).Where(Function(x) x <> "")
+                        Dim g = grupa(sifra)
+                        Dim ostatak = saldo(sifra)
+                        Dim iznos = ostatak
+                        If Not rashod Then
+                            Dim odDat = CDate(ulaz("OdDat"))
+                            Dim dug = linije.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("SSM_SIFRA")) = sifra).Sum(Function(x) SSIznos(x, "SSM_DUGUJE"))
+                            Dim stopa = If(g Is Nothing, 0D, SSIznos(g, "NG_POSTOTAK")) / 100D
+                            Dim dio = If(op.Name = "Amortizacija_Stalna", ((doDat.Year - odDat.Year) * 12 + doDat.Month - odDat.Month + 1) / 12D,
+                                         CDec((doDat.Date - odDat.Date).Days + 1) / If(Date.IsLeapYear(doDat.Year), 366D, 365D))
+                            iznos = Math.Min(Math.Round(dug * stopa * dio, 2), ostatak)
+                        End If
+                        If iznos <= 0 Then Continue For
+                        id += 1
+                        Dim r = linije.NewRow()
+                        r("SSM_ID") = id : r("SSM_VN") = vn : r("SSM_NALOG") = nalog : r("SSM_DATNALOG") = doDat : r("SSM_GODINA") = doDat.Year
+                        r("SSM_SIFRA") = sifra : r("SSM_DOK") = vn & "-" & nalog : r("SSM_DATDOK") = doDat
+                        r("SSM_PROTUKONTO") = If(g Is Nothing, DBNull.Value, g(If(rashod, "NG_KONTORAS", "NG_KONTOAM")))
+                        r("SSM_OPIS") = opis : r("SSM_DUGUJE") = 0D : r("SSM_POTRAZUJE") = iznos : r("SSM_SALDO") = -iznos : r("SSM_KNJIZENO") = False
+                        linije.Rows.Add(r)
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", If(linije.Select("SSM_VN = '" & vn & "' AND SSM_NALOG = '" & nalog & "'").Length = 0, "ERROR:", nalog)}}
+                Case "Knjizi_Stalna"
+                    ' The orders sent (FIELD1 kind, FIELD2 number, FIELD3 date) are marked posted; with the ledger (bSaGK) each
+                    ' line goes to the asset's account (the value correction's for depreciation) against its counter-account.
+                    Dim gk = If(CBool(ulaz("bSaGK")), Kept(firma, "GKStavke", True), Nothing)
+                    Dim proknjizeno = 0
+                    For Each n As DataRow In CType(ulaz("xDS"), DataSet).Tables(0).Rows
+                        For Each r In linije.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("SSM_VN")) = Convert.ToString(n("FIELD1")) AndAlso Convert.ToString(x("SSM_NALOG")) = Convert.ToString(n("FIELD2")) AndAlso CDate(x("SSM_DATNALOG")).Date = CDate(n("FIELD3")).Date AndAlso Not True.Equals(x("SSM_KNJIZENO"))).ToList()
+                            r("SSM_KNJIZENO") = True
+                            proknjizeno += 1
+                            If gk Is Nothing OrElse gk.Tables.Count = 0 Then Continue For
+                            Dim g = grupa(Convert.ToString(r("SSM_SIFRA")))
+                            Dim konto = If(g Is Nothing, "", Convert.ToString(g(If(Convert.ToString(r("SSM_VN")) = "AMOR", "NG_KONTOISP", "NG_KONTO"))))
+                            Dim gkId = gk.Tables(0).Rows.Cast(Of DataRow)().Select(Function(x) SSIznos(x, "GKM_ID")).DefaultIfEmpty(0D).Max()
+                            For Each strana In {Tuple.Create(konto, Convert.ToString(r("SSM_PROTUKONTO")), False), Tuple.Create(Convert.ToString(r("SSM_PROTUKONTO")), konto, True)}
+                                If strana.Item1 = "" Then Continue For
+                                gkId += 1
+                                Dim dug = If(strana.Item3, SSIznos(r, "SSM_POTRAZUJE"), SSIznos(r, "SSM_DUGUJE")), pot = If(strana.Item3, SSIznos(r, "SSM_DUGUJE"), SSIznos(r, "SSM_POTRAZUJE"))
+                                Dim l = gk.Tables(0).NewRow()
+                                l("GKM_ID") = gkId : l("GKM_VN") = r("SSM_VN") : l("GKM_NALOG") = r("SSM_NALOG") : l("GKM_DATNALOG") = r("SSM_DATNALOG") : l("GKM_GODINA") = CDate(r("SSM_DATNALOG")).Year
+                                l("GKM_KONTO") = strana.Item1 : l("GKM_PROTUKONTO") = strana.Item2 : l("GKM_OPIS") = r("SSM_OPIS") : l("GKM_DOK") = r("SSM_DOK") : l("GKM_DATDOK") = r("SSM_DATDOK")
+                                l("GKM_DUGUJE") = dug : l("GKM_POTRAZUJE") = pot : l("GKM_SALDO") = dug - pot : l("GKM_KNJIZENO") = True
+                                gk.Tables(0).Rows.Add(l)
+                            Next
+                        Next
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", proknjizeno > 0}, {"sMessage", ""}}
+                Case "BrisiNalog_Stalna"
+                    ' An order's unposted lines (kind, number and the year of its date).
+                    Dim brisati = linije.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("SSM_VN")) = Convert.ToString(ulaz("VN")) AndAlso Convert.ToString(x("SSM_NALOG")) = Convert.ToString(ulaz("Nalog")) AndAlso CDate(x("SSM_DATNALOG")).Year = CInt(ulaz("Godina")) AndAlso Not True.Equals(x("SSM_KNJIZENO"))).ToList()
+                    brisati.ForEach(Sub(x) linije.Rows.Remove(x))
+                    Return New Dictionary(Of String, Object) From {{"", brisati.Count > 0}, {"sMessage", ""}}
+                Case Else
+                    ' BrisiStavku_Stalna: the listed lines ("1,2,3") by id.
+                    Dim ids = Convert.ToString(ulaz("xStavke")).Split(","c).Select(Function(x) x.Trim()).ToList()
+                    Dim brisati = linije.Rows.Cast(Of DataRow)().Where(Function(x) ids.Contains(Convert.ToString(x("SSM_ID")))).ToList()
+                    brisati.ForEach(Sub(x) linije.Rows.Remove(x))
+                    Return New Dictionary(Of String, Object) From {{"", brisati.Count > 0}, {"sMessage", ""}}
+            End Select
+        End SyncLock
+    End Function
+
+    ''' <summary>
+    ''' The assets' inventories (family SSInventura: headers IZ_*, items IS_*): the journal (Godina 0) holds the unposted
+    ''' headers; a new header's number is one more than the year's count; a number already used in the year is reported
+    ''' (1); the items made for a header are the assets not written off by its date (balance of the journal's lines up
+    ''' to then; an asset with no lines counts), each unchecked (status 0) in its unit.
+    ''' </summary>
+    Private Function Inventura(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object), sredstva As DataRow(), linije As DataTable) As Dictionary(Of String, Object)
+        Dim ds = Kept(firma, "SSInventura", True)
+        If ds.Tables.Count = 0 Then
+            Dim z = ds.Tables.Add("tblSSInvZag")
+            z.Columns.Add("IZ_ID", GetType(Integer)) : z.Columns.Add("IZ_DOK") : z.Columns.Add("IZ_DATDOK", GetType(Date)) : z.Columns.Add("IZ_NAPOMENA") : z.Columns.Add("IZ_KNJIZENO", GetType(Boolean))
+            Dim st = ds.Tables.Add("tblSSInvSta")
+            st.Columns.Add("IS_ID", GetType(Integer)) : st.Columns.Add("IZ_ID", GetType(Integer)) : st.Columns.Add("IS_SIFRA") : st.Columns.Add("IS_STATUS", GetType(Short))
+            st.Columns.Add("IS_NAPOMENA") : st.Columns.Add("IS_OBRJED") : st.Columns.Add("IS_RASHOD", GetType(Short))
+        End If
+        Dim zag = ds.Tables("tblSSInvZag"), sta = ds.Tables("tblSSInvSta")
+        Dim odgovor = Function(t As DataTable) As Dictionary(Of String, Object)
+                          Dim d As New DataSet("Inventura")
+                          d.Tables.Add(t)
+                          Return New Dictionary(Of String, Object) From {{"", d}, {"sMessage", ""}}
+                      End Function
+        Select Case op.Name
+            Case "PopulateCBOGodinaSSInventura"
+                Dim t As New DataTable("Godine")
+                t.Columns.Add("DD") : t.Columns.Add("Naziv")
+                For Each g In zag.Rows.Cast(Of DataRow)().Where(Function(x) True.Equals(x("IZ_KNJIZENO"))).Select(Function(x) CDate(x("IZ_DATDOK")).Year).Distinct()
+                    t.Rows.Add(CStr(g), CStr(g))
+                Next
+                Return odgovor(t)
+            Case "PopulateGRIDZagSSInventura"
+                Dim godina = CInt(Val(ulaz("Godina")))
+                Dim t = zag.Clone()
+                For Each r In zag.Rows.Cast(Of DataRow)().Where(Function(x) If(godina = 0, Not True.Equals(x("IZ_KNJIZENO")), True.Equals(x("IZ_KNJIZENO")) AndAlso CDate(x("IZ_DATDOK")).Year = godina))
+                    t.ImportRow(r)
+                Next
+                Return odgovor(t)
+            Case "PopulateGRIDStaSSInventura"
+                Dim t = sta.Clone()
+                t.Columns.Add("SS_NAZIV") : t.Columns.Add("STATUS") : t.Columns.Add("RASHOD")
+                For Each r In sta.Rows.Cast(Of DataRow)().Where(Function(x) CInt(x("IZ_ID")) = CInt(ulaz("ZagID")))
+                    t.ImportRow(r)
+                    Dim s = sredstva.FirstOrDefault(Function(x) Convert.ToString(x("SS_SIFRA")) = Convert.ToString(r("IS_SIFRA")))
+                    If s IsNot Nothing Then t.Rows(t.Rows.Count - 1)("SS_NAZIV") = s("SS_NAZIV")
+                Next
+                Return odgovor(t)
+            Case "SS_INV_DajMiSljedeciBrojDokumenta"
+                Return New Dictionary(Of String, Object) From {{"", CStr(zag.Rows.Cast(Of DataRow)().Count(Function(x) CDate(x("IZ_DATDOK")).Year = CInt(ulaz("Godina"))) + 1)}}
+            Case "SS_INV_DaLiInventuraSaOvimBrojemVecPostoji"
+                Dim ima = zag.Rows.Cast(Of DataRow)().Any(Function(x) CInt(x("IZ_ID")) <> CInt(ulaz("ZagID")) AndAlso Convert.ToString(x("IZ_DOK")) = Convert.ToString(ulaz("Dok")) AndAlso CDate(x("IZ_DATDOK")).Year = CInt(ulaz("Godina")))
+                Return New Dictionary(Of String, Object) From {{"", If(ima, 1, 0)}, {"sMessage", ""}}
+            Case "SS_INV_SaveZag"
+                Dim id = CInt(ulaz("ZagID_Minus1New"))
+                Dim r = zag.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) CInt(x("IZ_ID")) = id)
+                If r Is Nothing Then
+                    id = zag.Rows.Cast(Of DataRow)().Select(Function(x) CInt(x("IZ_ID"))).DefaultIfEmpty(0).Max() + 1
+                    r = zag.Rows.Add(id, Nothing, Nothing, Nothing, False)
+                End If
+                r("IZ_DOK") = ulaz("Dok") : r("IZ_DATDOK") = ulaz("DatDok") : r("IZ_NAPOMENA") = ulaz("Napomena")
+                Return New Dictionary(Of String, Object) From {{"", id}}
+            Case "SS_INV_KreirajSveStavkeZaInventuru"
+                Dim zagId = CInt(ulaz("ZagID")), datum = CDate(ulaz("Datum")).Date
+                Dim id = sta.Rows.Cast(Of DataRow)().Select(Function(x) CInt(x("IS_ID"))).DefaultIfEmpty(0).Max()
+                For Each s In sredstva
+                    Dim sifra = Convert.ToString(s("SS_SIFRA"))
+                    Dim njegove = linije.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("SSM_SIFRA")) = sifra AndAlso CDate(x("SSM_DATNALOG")).Date <= datum).ToList()
+                    If njegove.Count > 0 AndAlso njegove.Sum(Function(x) SSIznos(x, "SSM_DUGUJE") - SSIznos(x, "SSM_POTRAZUJE")) <= 0 Then Continue For
+                    If sta.Select("IZ_ID = " & zagId & " AND IS_SIFRA = '" & sifra.Replace("'", "''") & "'").Length > 0 Then Continue For
+                    id += 1
+                    sta.Rows.Add(id, zagId, sifra, 0S, DBNull.Value, s("SS_OBRJED"), 0S)
+                Next
+                Return New Dictionary(Of String, Object) From {{"sMessage", ""}}
+            Case "SS_INV_DeleteZag"
+                For Each r In sta.Rows.Cast(Of DataRow)().Where(Function(x) CInt(x("IZ_ID")) = CInt(ulaz("ZagID"))).Concat(zag.Rows.Cast(Of DataRow)().Where(Function(x) CInt(x("IZ_ID")) = CInt(ulaz("ZagID")))).ToList()
+                    r.Table.Rows.Remove(r)
+                Next
+                Return New Dictionary(Of String, Object) From {{"sMessage", ""}}
+            Case Else
+                ' SS_INV_DeleteSta
+                For Each r In sta.Rows.Cast(Of DataRow)().Where(Function(x) CInt(x("IS_ID")) = CInt(ulaz("StaID"))).ToList()
+                    sta.Rows.Remove(r)
+                Next
+                Return New Dictionary(Of String, Object) From {{"sMessage", ""}}
+        End Select
+    End Function
+
+    ' The volunteers' headers whose items were made (company|header id): a header's items are made once, at its first read.
+    Private ReadOnly _volonterskiObracuni As New HashSet(Of String)
+
+    ''' <summary>
+    ''' The items of a volunteers' header (VOL_PopulateGridSta), made at its first read from the header and the workers
+    ''' (partners of type 256): each worker gets the header's base, unemployment rate and its amount (base x rate / 100),
+    ''' pension, meal and transport amounts. Kept in family VOLSta, which then answers the read.
+    ''' </summary>
+    Private Sub VolonterskeStavke(firma As String, ulaz As Dictionary(Of String, Object))
+        SyncLock _lock
+            Dim zagId = CInt(ulaz("ZagID"))
+            If Not _volonterskiObracuni.Add(firma & "|" & zagId) Then Exit Sub
+            Dim zag = SSRedovi(firma, "VOLZag").FirstOrDefault(Function(x) Convert.ToString(x("VZ_ID")) = CStr(zagId))
+            If zag Is Nothing Then Exit Sub
+            Dim sta = Kept(firma, "VOLSta", True).Tables(0)
+            Dim id = sta.Rows.Cast(Of DataRow)().Select(Function(x) CInt(x("VS_ID"))).DefaultIfEmpty(0).Max()
+            For Each p In SSRedovi(firma, "Partneri").Where(Function(x) Convert.ToString(x("P_TIP")) = "256")
+                id += 1
+                Dim osnovica = SSIznos(zag, "VZ_OSNOVICA"), posto = SSIznos(zag, "VZ_NEZ_POSTO")
+                sta.Rows.Add(id, zagId, p("P_SIFRA"), osnovica, posto, Math.Round(osnovica * posto / 100D, 2), SSIznos(zag, "VZ_PIO_IZNOS"), SSIznos(zag, "VZ_TO"), SSIznos(zag, "VZ_PR"), p("P_NAZIV"))
+            Next
+        End SyncLock
+    End Sub
+
+End Class
