@@ -13,6 +13,24 @@ Partial Public Class FaktureSchedule
     End Sub
 
     ''' <summary>
+    ''' The wholesale warehouses that the user has a right on, as FaktureForm binds them (the project's import of
+    ''' classDocumentManager had given Load its document folders instead): the first is focused and its templates load.
+    ''' </summary>
+    Private Sub PopulateTLV()
+        dtTLV = classSklad.PopulateSkladistaTLV(VrstaSkladista, True, -1)
+        dvTLV = dtTLV.DefaultView
+        dvTLV.Sort = "ID"
+        TLV.DataSource = dvTLV
+        TLV.ExpandAll()
+        If TLV.AllNodesCount > 1 Then
+            TLV.MoveNext()
+            _Konto = CShort(TLV.FocusedNode.GetDisplayText(tlvSKL_ID))
+            PostaviPravo(_Konto)
+            PopulateGridZagPrekoKlase()
+        End If
+    End Sub
+
+    ''' <summary>
     ''' The lines of one template, from the service operation PopulateGridSchSta, handed to
     ''' PopulateGridStaPrekoKlaseCallBack as the other loaders do.
     ''' </summary>

@@ -148,6 +148,9 @@ Partial Public Class Store
         ' The goods documents' headers and lines (Roba.vb).
         Dim roba = Robno(op, firma, ulaz)
         If roba IsNot Nothing Then Return roba
+        ' The tools page's jobs (Alati.vb).
+        Dim alat = Alati(op, firma, ulaz)
+        If alat IsNot Nothing Then Return alat
         ' The auxiliary documents and the reversals (PomocniDokumenti.vb, Reversi.vb).
         Dim pomocni = PomocniDokument(op, firma, ulaz)
         If pomocni IsNot Nothing Then Return pomocni

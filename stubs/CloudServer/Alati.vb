@@ -1,0 +1,129 @@
+' Stand-in cloud server: the tools page's jobs. The automatic invoices' templates (FaktureSchedule): CloudRMSCH SaveZag /
+' SaveSta send the program's classSCHZag / classSCHSta objects and the template's schedule (xDT: one row of the job's
+' fields), kept as rows of tblRMZag / tblRMSta / tblSCH of the family "SCH"; CloudRM4 PopulateGridSchZagByte gives the
+' templates of a warehouse (with a line of the code asked for, if one is) with their partner's name, PopulateGridSchSta a
+' template's lines, FaktureSch_LoadZag / _LoadSta one template (its schedule as job_sch) or line; CloudRM FaktureSch_Grid
+' lists the templates' scheduled jobs (the automatic invoices' overview).
+Partial Public Class Store
+
+    Private Shared ReadOnly Sabloni As String() = {"PopulateGridSchZagByte", "PopulateGridSchSta", "FaktureSch_LoadZag", "FaktureSch_LoadSta", "FaktureSch_Grid", "DeleteSchZag", "DeleteSchSta"}
+
+    ''' <summary>The answer of an automatic invoices' template operation, or Nothing for any other operation.</summary>
+    Private Function Alati(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        If Not (op.Contract = "ICloudRMSCH" AndAlso (op.Name = "SaveZag" OrElse op.Name = "SaveSta")) AndAlso Not Sabloni.Contains(op.Name) Then Return Nothing
+        Dim vrijednost = Function(k As String) As Object
+                             Dim v As Object = Nothing
+                             ulaz.TryGetValue(k, v)
+                             Return v
+                         End Function
+        SyncLock _lock
+            Dim ds = Kept(firma, "SCH", True)
+            Dim zag = RobnaTabela(ds, "tblRMZag", Tip("classSCHZag"))
+            Dim sta = RobnaTabela(ds, "tblRMSta", Tip("classSCHSta"))
+            If Not ds.Tables.Contains("tblSCH") Then
+                Dim t = ds.Tables.Add("tblSCH")
+                t.Columns.Add("RMZ_ID", GetType(Integer)) : t.Columns.Add("SCH_ID", GetType(Integer)) : t.Columns.Add("job_sch") : t.Columns.Add("job_id") : t.Columns.Add("SCH_ENABLED", GetType(Boolean))
+            End If
+            Dim sch = ds.Tables("tblSCH")
+            Select Case op.Name
+                Case "SaveZag", "SaveSta"
+                    Dim o = ulaz.Values.FirstOrDefault(Function(v) v IsNot Nothing AndAlso v.GetType().Name = If(op.Name = "SaveZag", "classSCHZag", "classSCHSta"))
+                    Dim t = RobnaTabela(ds, If(op.Name = "SaveZag", "tblRMZag", "tblRMSta"), o.GetType())
+                    Dim red = t.NewRow()
+                    For Each p In Polja(o.GetType())
+                        Dim v = p.GetValue(o)
+                        If t.Columns.Contains(p.Name.Substring(4)) Then red(p.Name.Substring(4)) = If(v Is Nothing OrElse Date.MinValue.Equals(v), DBNull.Value, v)
+                    Next
+                    Dim staro = CInt(If(IsDBNull(red(0)), 0, red(0)))
+                    Dim novo = If(staro > 0, staro, NajveciId(ds) + 1)
+                    red(0) = novo
+                    Dim postojeci = t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) CInt(r(0)) = novo)
+                    If postojeci IsNot Nothing Then t.Rows.Remove(postojeci)
+                    t.Rows.Add(red)
+                    ' The template's schedule: its job's fields in the order FaktureSch_LoadZag gives them back (job_sch).
+                    Dim raspored = TryCast(vrijednost("xDT"), DataTable)
+                    If op.Name = "SaveZag" AndAlso raspored IsNot Nothing AndAlso raspored.Rows.Count > 0 Then
+                        Dim r = raspored.Rows(0)
+                        Dim stari = sch.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) CInt(x("RMZ_ID")) = novo)
+                        Dim s = If(stari, sch.NewRow())
+                        s("RMZ_ID") = novo
+                        If stari Is Nothing Then s("SCH_ID") = sch.Rows.Count + 1 : sch.Rows.Add(s)
+                        s("job_sch") = String.Join("|", {"enabled", "freq_type", "freq_interval", "freq_subday_type", "freq_subday_interval", "freq_relative_interval", "freq_recurrence_factor", "active_start_date", "active_end_date", "active_start_time", "active_end_time", "job_id"}.Select(Function(k) Convert.ToString(r(k))))
+                        s("job_id") = r("job_id") : s("SCH_ENABLED") = Convert.ToString(r("enabled")) = "1"
+                    End If
+                    Return Odgovor(op, New Dictionary(Of String, Object) From {{"newID", novo}, {"oldID", staro}, {"sOdgovor", ""}})
+                Case "DeleteSchZag", "DeleteSchSta"
+                    ' A template goes with its lines and schedule; the lines' delete names them (niz: their ids, comma-separated).
+                    Dim id = CInt(If(vrijednost("zagId"), 0))
+                    Dim brisani = If(op.Name = "DeleteSchZag", zag.Select("RMZ_ID = " & id).Concat(sta.Select("RMZ_ID = " & id)).Concat(sch.Select("RMZ_ID = " & id)),
+                                     sta.Rows.Cast(Of DataRow)().Where(Function(r) Convert.ToString(vrijednost("niz")).Split(","c).Contains(Convert.ToString(r(0))))).ToList()
+                    For Each r In brisani
+                        r.Table.Rows.Remove(r)
+                    Next
+                    Return Odgovor(op, New Dictionary(Of String, Object) From {{"brojObrisanih", brisani.Count}, {"sOdgovor", ""}})
+            End Select
+            Dim pogled As New DataSet("SCH")
+            Select Case op.Name
+                Case "PopulateGridSchZagByte"
+                    Dim t = zag.Clone()
+                    For Each k In {"P_NAZIV", "ISPORUKA_NACIN", "ISPORUKA_STATUS"}
+                        t.Columns.Add(k)
+                    Next
+                    Dim sifra = Convert.ToString(vrijednost("Sifra"))
+                    For Each r As DataRow In zag.Rows
+                        If Convert.ToString(r("RMZ_SKLADISTE")) <> Convert.ToString(vrijednost("Konto")) Then Continue For
+                        If sifra <> "" AndAlso sta.Select("RMZ_ID = " & CInt(r(0)) & " AND RMS_SIFRA = '" & sifra.Replace("'", "''") & "'").Length = 0 Then Continue For
+                        t.ImportRow(r)
+                        t.Rows(t.Rows.Count - 1)("P_NAZIV") = NazivPartnera(firma, r("RMZ_PARTNER"))
+                    Next
+                    pogled.Tables.Add(t)
+                Case "PopulateGridSchSta", "FaktureSch_LoadSta"
+                    Dim t = sta.Clone()
+                    For Each r In sta.Select(If(op.Name = "FaktureSch_LoadSta", "RMS_ID = ", "RMZ_ID = ") & CInt(If(vrijednost("ZagID"), vrijednost("StaID"))))
+                        t.ImportRow(r)
+                    Next
+                    pogled.Tables.Add(t)
+                Case "FaktureSch_LoadZag"
+                    Dim t = zag.Clone()
+                    Dim j As New DataTable("job") : j.Columns.Add("job_sch")
+                    For Each r In zag.Select("RMZ_ID = " & CInt(vrijednost("ZagID")))
+                        t.ImportRow(r)
+                        j.Rows.Add(sch.Select("RMZ_ID = " & CInt(r(0))).Select(Function(x) x("job_sch")).FirstOrDefault())
+                    Next
+                    pogled.Tables.Add(t) : pogled.Tables.Add(j)
+                Case "FaktureSch_Grid"
+                    ' The overview of the automatic invoices: each template's job, its warehouse and partner, from when it runs.
+                    Dim t = pogled.Tables.Add("SCH")
+                    For Each k In {"SCH_ID", "SCH_FAZ_ID", "SCH_JOB_NAME", "SCH_ENABLED", "RMZ_SKLADISTE", "RMZ_DOK", "RMZ_DATDOK", "P_NAZIV"}
+                        t.Columns.Add(k, If(k = "SCH_ENABLED", GetType(Boolean), If(k = "RMZ_DATDOK", GetType(Date), If(k.EndsWith("ID") OrElse k = "RMZ_SKLADISTE", GetType(Integer), GetType(String)))))
+                    Next
+                    For Each s As DataRow In sch.Rows
+                        Dim r = zag.Select("RMZ_ID = " & CInt(s("RMZ_ID"))).FirstOrDefault()
+                        If r Is Nothing Then Continue For
+                        Dim pocetak = Convert.ToString(s("job_sch")).Split("|"c)(7)
+                        t.Rows.Add(s("SCH_ID"), s("RMZ_ID"), s("job_id"), s("SCH_ENABLED"), r("RMZ_SKLADISTE"), "", Date.ParseExact(pocetak, "yyyyMMdd", Globalization.CultureInfo.InvariantCulture), NazivPartnera(firma, r("RMZ_PARTNER")))
+                    Next
+            End Select
+            Dim izlaz As New Dictionary(Of String, Object)
+            If op.ReturnType IsNot Nothing Then izlaz("") = Napravi(op.ReturnType, "Result", pogled, VrstaOperacije.Citanje, Nothing)
+            For Each p In op.Params.Where(Function(x) x.IsByRef)
+                izlaz(p.Name) = Napravi(p.Type, p.Name, pogled, VrstaOperacije.Citanje, Nothing, ulaz(p.Name))
+            Next
+            Return izlaz
+        End SyncLock
+    End Function
+
+    ''' <summary>The program's type of that name that has header/line values.</summary>
+    Private Shared Function Tip(ime As String) As Type
+        Return AppDomain.CurrentDomain.GetAssemblies().Where(Function(a) Not a.IsDynamic).SelectMany(AddressOf Tipovi).FirstOrDefault(Function(x) x.Name = ime AndAlso Polja(x).Any())
+    End Function
+
+    ''' <summary>The kept partner's name (P_NAZIV), "" when it is not kept.</summary>
+    Private Function NazivPartnera(firma As String, sifra As Object) As String
+        Dim partneri = Kept(firma, "Partneri", False)
+        If partneri Is Nothing OrElse partneri.Tables.Count = 0 Then Return ""
+        Dim p = partneri.Tables(0).Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("P_SIFRA")) = Convert.ToString(sifra))
+        Return If(p Is Nothing, "", Convert.ToString(p("P_NAZIV")))
+    End Function
+
+End Class

@@ -1,0 +1,201 @@
+Imports System.ComponentModel
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports LineWin
+
+' The jobs of the AL page (tools) not run before: the ribbon click of MainForm opens the screen, the screen takes its
+' input, and the stand-in cloud server (stubs/CloudServer, in-process on 127.0.0.1) keeps and answers what was sent.
+Public Class JobsAlatiTests
+    Implements IDisposable
+
+    Private ReadOnly server As CloudServer.Server
+
+    Public Sub New()
+        Prijavi()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, Podaci(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+    End Sub
+
+    ' What the documents start from and the program has no save of (as JobsFaktureTests): a wholesale warehouse (1) with the
+    ' signed-in user's right, the unit, the articles' prices there, the tariff and the company's record; the server's seed.
+    Private Shared Function Podaci() As String
+        Dim folder = Path.Combine(Path.GetTempPath(), "JobsAlati_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Dim pisi = Sub(porodica As String, tabela As String, kolone As String(), redovi As Object()())
+                       Dim ds As New DataSet(porodica)
+                       Dim t = ds.Tables.Add(tabela)
+                       For Each k In kolone
+                           t.Columns.Add(k)
+                       Next
+                       For Each r In redovi
+                           t.Rows.Add(r)
+                       Next
+                       ds.WriteXml(Path.Combine(folder, porodica & ".xml"), XmlWriteMode.IgnoreSchema)
+                   End Sub
+        pisi("Sklad", "tblSklad", {"SKL_ID", "SKL_NAZIV", "SKL_VRSTA_SKLADISTA", "SKL_AKTIVNO"}, {New Object() {1, "Veleprodaja centar", 1, 1}})
+        pisi("SkladUserRights", "tblSkladUserRights", {"SUR_ID", "SUR_USERID", "SUR_SKLADISTE", "SUR_VRSTAPRAVA"}, {New Object() {1, GetUser.UserID, 1, 4}})
+        pisi("ObrJed", "tblObrJed", {"OJ_ID", "OJ_NAZIV", "OJ_Aktivno"}, {New Object() {"1", "Centrala", 1}})
+        pisi("SkladCijene_Stream", "tblSkladCijene", {"SKC_SKLADISTE", "SKC_SIFRA", "SKC_NC", "SKC_CIJENABEZ", "SKC_CIJENASA", "SKC_AKTIVNO"},
+             {New Object() {1, "A1", "8", "10", "11.70", "true"}, New Object() {1, "A2", "4", "5", "5.85", "true"}})
+        pisi("Tarife", "tblTarife", {"TAR_BROJ", "TAR_NAZIV", "TAR_POSTO", "TAR_Aktivno"}, {New Object() {"E", "PDV 17%", 17, 1}})
+        pisi("MojaFirma", "tblMojaFirma", {"FirmaIme", "DomVal", "RTF", "FakturaText", "PredracunText"}, {New Object() {"Demo d.o.o.", "BAM", "", "0", "0"}})
+        Return folder
+    End Function
+
+    ' The buyer, the buyers' account and the two articles, saved through the program's own code-list saves.
+    Private Shared Sub Sifre()
+        OsvjeziMojaFirma(gFirmaGUID)
+        classSklad.QueueSklad(1)
+        classSklad.QueueSkladUserRights(1)
+        classCjenovnik.QueueSkladCijene_Stream(1)
+        classObrJed.QueueObrJed(1)
+        classDrzaveKantoniOpcine.QueueDrzave(1)
+        classDrzaveKantoniOpcine.QueueKantoni(1)
+        classDrzaveKantoniOpcine.QueueGradovi(1)
+        classKonta.QueueKonta(1)
+        Dim k = classKonta.cacheKonta.NewRow()
+        k("K_KONTO") = "2110" : k("K_OPISKONTA") = "Kupci u zemlji" : k("K_TIPKONTA") = "152"
+        classKonta.Snimi(True, k)
+        classPartneri.QueuePartneri(1)
+        Dim p = classPartneri.cachePartneri.NewRow
+        p("P_SIFRA") = "K1" : p("P_NAZIV") = "Kupac d.o.o." : p("P_TIP") = 254 : p("P_Aktivno") = 1
+        Dim cp As New classPartneri()
+        cp.SnimiAsync(True, p)
+        classArtikal.QueueArtikli(1)
+        For Each a In {({"A1", "Mlijeko", "l"}), ({"A2", "Hljeb", "kom"})}
+            Dim r = classArtikal.cacheArtikli.NewRow()
+            r("ART_SIFRA") = a(0) : r("ART_NAZIV") = a(1) : r("ART_JM") = a(2) : r("ART_GRUPA") = 1 : r("ART_TARIFA") = "E" : r("ART_VRSTA") = 0 : r("ART_AKTIVNO") = True
+            Using c As New classArtikal
+                c.Snimi(r)
+            End Using
+        Next
+        Assert.True(SacekajDok(Function()
+                                   classPartneri.QueuePartneri(1)
+                                   Return classPartneri.cachePartneri.Rows.Find("K1") IsNot Nothing
+                               End Function))
+        classKonta.QueueKonta(1)
+        classTarife.QueueTarife(1)
+        classArtikal.QueueArtikli(1)
+    End Sub
+
+    ' A field as a person fills it: the text, then leaving the field (Validating, Validated).
+    Private Shared Function Unesi(ByVal polje As Control, ByVal tekst As String) As Boolean
+        polje.Text = tekst
+        Dim e As New CancelEventArgs()
+        GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(polje, New Object() {e})
+        If Not e.Cancel Then GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(polje, New Object() {EventArgs.Empty})
+        Return Not e.Cancel
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        server.Stop()
+    End Sub
+
+    ''' <summary>Runs a form's Load, which a shown main window's MDI child gets (the test's main window stays hidden).</summary>
+    Private Shared Function Ucitaj(Of T As Form)(ByVal forma As T) As T
+        GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(forma, New Object() {EventArgs.Empty})
+        Return forma
+    End Function
+
+    Private Shared Function Pokreni(Of T As Form)(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As T
+        Return Ucitaj(Otvori(Of T)(f, strana, komanda))
+    End Function
+
+    ''' <summary>Runs the call, closes each modal window it opens and gives their texts.</summary>
+    Private Shared Function TekstoviPoruka(ByVal poziv As Action) As List(Of String)
+        Dim tekstovi As New List(Of String)
+        Dim zatvoreni As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim f = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal AndAlso Not zatvoreni.Contains(x))
+                                   If f Is Nothing Then Exit Sub
+                                   zatvoreni.Add(f)
+                                   tekstovi.Add(f.GetType().Name & ": " & f.Text & " " & String.Join(" | ", f.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(p) p.FieldType Is GetType(String)).Select(Function(p) CStr(p.GetValue(f)))))
+                                   f.Close()
+                               End Sub
+            t.Start()
+            poziv()
+            t.Stop()
+        End Using
+        Return tekstovi
+    End Function
+
+    ' The automatic invoices' template (ALAutoTemplate -> FaktureSchedule) of the wholesale warehouse: a header without
+    ' buyer is refused, the header with buyer, account and unit is saved with its schedule (daily, enabled), two lines
+    ' are saved; a new screen reads the template and its lines back, and the automatic invoices' overview (ALAutoFakture
+    ' -> AutoFakturePregledForm) lists the template's job with its buyer, enabled.
+    <Fact>
+    Public Sub AutomaticInvoiceTemplateSavesAHeaderWithTwoLinesThatTheOverviewLists()
+        Sifre()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim s = Pokreni(Of FaktureSchedule)(f, f.rpALATI, f.ALAutoTemplate)
+            Assert.True(SacekajDok(Function() s.TLV.FocusedNode IsNot Nothing))
+            Assert.Equal("1", s.TLV.FocusedNode.GetDisplayText(s.tlvSKL_ID))
+            Assert.True(SacekajDok(Function() s.GCZag.DataSource IsNot Nothing))
+            Assert.Equal(0, s.GVZag.RowCount)
+            Klik(s.btnNovoZaglavlje)
+            Dim poruke = TekstoviPoruka(Sub() Klik(s.btnSnimiZag))
+            Assert.Equal(1, poruke.Count)
+            Assert.Equal(0, s.GVZag.RowCount)
+            ' The buyer's field shows a notice of the partner (as the invoice's does).
+            ZatvoriPoruke(Sub() Unesi(s.txtKupac, "K1"))
+            Unesi(s.txtKontoPar, "2110")
+            Unesi(s.txtObrJed, "1")
+            poruke = TekstoviPoruka(Sub() Klik(s.btnSnimiZag))
+            Assert.True(poruke.Count = 0, String.Join(Environment.NewLine, poruke))
+            Assert.True(SacekajDok(Function() s.GVZag.RowCount = 1 AndAlso CInt(s.GVZag.GetFocusedRowCellValue(s.colRMZ_ID)) > 0))
+            Klik(s.btnNovaStavka)
+            For Each st In {({"A1", 2D, 10D}), ({"A2", 3D, 5D})}
+                Assert.True(Unesi(s.txtSifra, CStr(st(0))))
+                s.ceKolicina.EditValue = st(1)
+                Unesi(s.ceKolicina, CStr(st(1)))
+                s.ceVPC.EditValue = st(2)
+                Unesi(s.ceVPC, CStr(st(2)))
+                poruke = TekstoviPoruka(Sub() Klik(s.btnSnimiSta))
+                Assert.True(poruke.Count = 0, String.Join(Environment.NewLine, poruke))
+            Next
+            Assert.True(SacekajDok(Function() s.GVSta.RowCount = 2 AndAlso Enumerable.Range(0, 2).All(Function(i) CInt(s.GVSta.GetRowCellValue(i, s.colRMS_ID)) > 0)))
+            Klik(s.btnOtkaziSta)
+            Sacekaj(5)
+            ZatvoriPoruke(Sub() s.Close())
+            s = Pokreni(Of FaktureSchedule)(f, f.rpALATI, f.ALAutoTemplate)
+            Assert.True(SacekajDok(Function() s.GVZag.RowCount = 1))
+            Assert.Equal("K1", s.GVZag.GetFocusedRowCellValue(s.colRMZ_PARTNER))
+            Assert.True(SacekajDok(Function() s.GVSta.RowCount = 2))
+            Assert.Equal({"A1|2", "A2|3"}, Enumerable.Range(0, 2).Select(Function(i) s.GVSta.GetRowCellValue(i, s.colRMS_SIFRA) & "|" & CDec(s.GVSta.GetRowCellValue(i, s.colRMS_IZLAZ))).OrderBy(Function(x) x).ToArray())
+            ZatvoriPoruke(Sub() s.Close())
+            Dim a = Pokreni(Of AutoFakturePregledForm)(f, f.rpALATI, f.ALAutoFakture)
+            Assert.Equal(1, a.GView.RowCount)
+            Assert.Equal("Kupac d.o.o.", a.GView.GetRowCellValue(0, a.colP_NAZIV))
+            Assert.Equal(True, a.GView.GetRowCellValue(0, a.colSCH_ENABLED))
+            a.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Proba()
+        Dim log As New Text.StringBuilder
+        Using f As New MainForm
+            Dim stavke = {f.ALAutoFakture, f.ALAutoTemplate, f.ALDocumnetManager, f.ALCjeneDobavljaca, f.ALEvidencije, f.ALIsporuke, f.ALOtplatniPlanovi, f.ALRascjepi, f.ALKontole_UprisjecenjeNC, f.ALKontole_UplateMP, f.ALKontole_FaktPred, f.ALKontroleRM_GK, f.ALKontrola_Robno, f.ALKontole_Cijene, f.btnALKnjigaRokova}
+            For Each s In stavke
+                Try
+                    Dim poruke = TekstoviPoruka(Sub() KlikniMeni(f, f.rpALATI, s))
+                    Dim m = f.MdiChildren.LastOrDefault()
+                    log.AppendLine(s.Name & " -> " & If(m Is Nothing, "-", m.GetType().Name) & " " & String.Join(";", poruke))
+                    If m IsNot Nothing Then
+                        poruke = TekstoviPoruka(Sub() Ucitaj(m))
+                        Sacekaj(20)
+                        log.AppendLine("   load: " & String.Join(";", poruke))
+                        m.Close()
+                    End If
+                Catch ex As Exception
+                    log.AppendLine(s.Name & " EX " & ex.ToString())
+                End Try
+            Next
+        End Using
+        IO.File.WriteAllText("/tmp/al/proba.txt", log.ToString())
+    End Sub
+
+End Class
