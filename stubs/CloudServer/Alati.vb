@@ -3,10 +3,11 @@
 ' fields), kept as rows of tblRMZag / tblRMSta / tblSCH of the family "SCH"; CloudRM4 PopulateGridSchZagByte gives the
 ' templates of a warehouse (with a line of the code asked for, if one is) with their partner's name, PopulateGridSchSta a
 ' template's lines, FaktureSch_LoadZag / _LoadSta one template (its schedule as job_sch) or line; CloudRM FaktureSch_Grid
-' lists the templates' scheduled jobs (the automatic invoices' overview).
+' lists the templates' scheduled jobs (the automatic invoices' overview). A contract's print data (CloudAlati
+' Ugovori_GetZagData): its kept header (family TenderiZag) with its partner's card.
 Partial Public Class Store
 
-    Private Shared ReadOnly Sabloni As String() = {"PopulateGridSchZagByte", "PopulateGridSchSta", "FaktureSch_LoadZag", "FaktureSch_LoadSta", "FaktureSch_Grid", "DeleteSchZag", "DeleteSchSta"}
+    Private Shared ReadOnly Sabloni As String() = {"Ugovori_GetZagData", "PopulateGridSchZagByte", "PopulateGridSchSta", "FaktureSch_LoadZag", "FaktureSch_LoadSta", "FaktureSch_Grid", "DeleteSchZag", "DeleteSchSta"}
 
     ''' <summary>The answer of an automatic invoices' template operation, or Nothing for any other operation.</summary>
     Private Function Alati(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
@@ -91,6 +92,22 @@ Partial Public Class Store
                         j.Rows.Add(sch.Select("RMZ_ID = " & CInt(r(0))).Select(Function(x) x("job_sch")).FirstOrDefault())
                     Next
                     pogled.Tables.Add(t) : pogled.Tables.Add(j)
+                Case "Ugovori_GetZagData"
+                    ' A contract's print data: its kept header with its partner's card (P_..., the city's name G_GRADIME).
+                    Dim ugovori = Kept(firma, "TenderiZag", False)
+                    Dim t = ugovori.Tables(0).Clone()
+                    For Each k In {"P_NAZIV", "P_ULICA", "P_ZIP", "G_GRADIME", "P_JIB", "P_DIREKTOR"}.Where(Function(x) Not t.Columns.Contains(x))
+                        t.Columns.Add(k)
+                    Next
+                    Dim partneri = Kept(firma, "Partneri", False)
+                    For Each r In ugovori.Tables(0).Select("UG_ID = " & CInt(vrijednost("UgovorID")))
+                        t.ImportRow(r)
+                        Dim p = If(partneri Is Nothing OrElse partneri.Tables.Count = 0, Nothing, partneri.Tables(0).Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("P_SIFRA")) = Convert.ToString(r("UG_ZAKUPACID"))))
+                        For Each k In {"P_NAZIV", "P_ULICA", "P_ZIP", "P_JIB", "P_DIREKTOR"}.Where(Function(x) p IsNot Nothing AndAlso p.Table.Columns.Contains(x))
+                            t.Rows(t.Rows.Count - 1)(k) = p(k)
+                        Next
+                    Next
+                    pogled.Tables.Add(t)
                 Case "FaktureSch_Grid"
                     ' The overview of the automatic invoices: each template's job, its warehouse and partner, from when it runs.
                     Dim t = pogled.Tables.Add("SCH")

@@ -174,6 +174,98 @@ Public Class JobsAlatiTests
         End Using
     End Sub
 
+    ''' <summary>Runs the call, answers each message box it opens (yes to a question, else closes it) and gives their texts.</summary>
+    Private Shared Function Odgovori(ByVal poziv As Action) As List(Of String)
+        Dim lista As New List(Of String)
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim m = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal)
+                                   If m Is Nothing Then Exit Sub
+                                   lista.Add(String.Join(" | ", m.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) CStr(x.GetValue(m)))))
+                                   Dim da = Dugmad(m).FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes OrElse b.Text.Replace("&", "") = "Yes")
+                                   If da Is Nothing Then m.Close() Else da.PerformClick()
+                               End Sub
+            t.Start()
+            poziv()
+            t.Stop()
+        End Using
+        Return lista
+    End Function
+
+    Private Shared Iterator Function Dugmad(ByVal c As Control) As IEnumerable(Of Button)
+        For Each d As Control In c.Controls
+            If TypeOf d Is Button Then Yield CType(d, Button)
+            For Each b In Dugmad(d)
+                Yield b
+            Next
+        Next
+    End Function
+
+    ' A contract with a customer (ALUgovoriKupci -> UgovoriTenderiForm) beyond its save: of its two items, one is changed
+    ' (quantity 100 -> 150) and one deleted (the question answered yes); the reopened screen reads back the one item with
+    ' its new quantity, and the contract's print (ALUgovorPrint) names the contract and its partner.
+    <Fact>
+    Public Sub ContractItemIsChangedAnotherDeletedAndTheContractPrinted()
+        Sifre()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim u = Pokreni(Of UgovoriTenderiForm)(f, f.rpALATI, f.ALUgovoriKupci)
+            Assert.True(SacekajDok(Function() TypeOf u.GCZag.DataSource Is DataTable))
+            Klik(u.btnNovoZaglavlje)
+            u.txtBroj.Text = "UG-7"
+            u.deDatum.EditValue = New Date(gUserGodina, 3, 1)
+            u.MRUNaslov.Text = "Godisnja isporuka"
+            ZatvoriPoruke(Sub() Unesi(u.txtPartner, "K1"))
+            Dim poruke = TekstoviPoruka(Sub() Klik(u.btnSnimiZag))
+            Assert.True(poruke.Count = 0, String.Join(Environment.NewLine, poruke))
+            Assert.True(SacekajDok(Function() CInt(u.GVZag.GetRowCellValue(0, u.colUG_ID)) > 0))
+            Dim id = CInt(u.GVZag.GetRowCellValue(0, u.colUG_ID))
+            Klik(u.btnNovaStavka)
+            For Each stavka In {({"A1", "100"}), ({"A2", "4"})}
+                Unesi(u.txtSifra, stavka(0))
+                u.ceKolicina.EditValue = CDec(stavka(1))
+                u.ceVPC.EditValue = 2.5D
+                poruke = TekstoviPoruka(Sub() Klik(u.btnSnimiSta))
+                Assert.True(poruke.Count = 0, String.Join(Environment.NewLine, poruke))
+            Next
+            Assert.True(SacekajDok(Function() u.GVSta.RowCount = 2 AndAlso {0, 1}.All(Function(i) CInt(u.GVSta.GetRowCellValue(i, u.colUGS_ID)) > 0)))
+            Klik(u.btnOtkaziSta)
+            Dim red = Function(sifra As String) {0, 1}.First(Function(i) CStr(u.GVSta.GetRowCellValue(i, u.colUGS_SIFRA)) = sifra)
+            ' The change: A1's quantity.
+            u.GVSta.FocusedRowHandle = red("A1")
+            Klik(u.btnIzmjeniStavku)
+            Assert.Equal("A1", u.txtSifra.Text)
+            Assert.Equal(100D, CDec(u.ceKolicina.EditValue))
+            u.ceKolicina.EditValue = 150D
+            poruke = TekstoviPoruka(Sub() Klik(u.btnSnimiSta))
+            Assert.True(poruke.Count = 0, String.Join(Environment.NewLine, poruke))
+            Sacekaj(5)
+            ' The delete: A2, as the Delete key in the items' grid asks for it.
+            u.GVSta.ClearSelection()
+            u.GVSta.FocusedRowHandle = red("A2")
+            u.GVSta.SelectRow(u.GVSta.FocusedRowHandle)
+            Assert.Equal(1, Odgovori(Sub() GetType(DevExpress.XtraGrid.Views.Base.BaseView).GetMethod("OnHostKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.FlattenHierarchy).Invoke(u.GVSta, New Object() {New KeyEventArgs(Keys.Delete)})).Count)
+            Assert.Equal(1, u.GVSta.RowCount)
+            Sacekaj(5)
+            ' The print of the focused contract opens its preview.
+            Dim prije = Application.OpenForms.Count
+            GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(u.btnPrint_Ugovor_Standard, New Object() {Nothing})
+            Assert.Equal(prije + 1, Application.OpenForms.Count)
+            Application.OpenForms.Cast(Of Form)().Last().Close()
+            u.Close()
+            u = Pokreni(Of UgovoriTenderiForm)(f, f.rpALATI, f.ALUgovoriKupci)
+            Assert.True(SacekajDok(Function() u.GVZag.RowCount = 1))
+            Assert.True(SacekajDok(Function() u.GVSta.RowCount = 1))
+            Assert.Equal("A1", CStr(u.GVSta.GetRowCellValue(0, u.colUGS_SIFRA)))
+            Assert.Equal(150D, CDec(u.GVSta.GetRowCellValue(0, u.colUGS_TRAZENAKOLICINA)))
+            u.Close()
+            Using r As New ALUgovorPrint(id, 0, 0)
+                Assert.Contains("UGOVOR BROJ:UG-7", r.lblTekstTopRich.Html)
+                Assert.Contains("Kupac d.o.o.", r.lblTekstTopRich.Html)
+            End Using
+        End Using
+    End Sub
+
     <Fact>
     Public Sub Proba()
         Dim log As New Text.StringBuilder
