@@ -4,10 +4,11 @@
 ' templates of a warehouse (with a line of the code asked for, if one is) with their partner's name, PopulateGridSchSta a
 ' template's lines, FaktureSch_LoadZag / _LoadSta one template (its schedule as job_sch) or line; CloudRM FaktureSch_Grid
 ' lists the templates' scheduled jobs (the automatic invoices' overview). A contract's print data (CloudAlati
-' Ugovori_GetZagData): its kept header (family TenderiZag) with its partner's card.
+' Ugovori_GetZagData): its kept header (family TenderiZag) with its partner's card. The norms' list (CloudRMServisi
+' PopulateGridNormativiZag) of the kind sent.
 Partial Public Class Store
 
-    Private Shared ReadOnly Sabloni As String() = {"Ugovori_GetZagData", "PopulateGridSchZagByte", "PopulateGridSchSta", "FaktureSch_LoadZag", "FaktureSch_LoadSta", "FaktureSch_Grid", "DeleteSchZag", "DeleteSchSta"}
+    Private Shared ReadOnly Sabloni As String() = {"Ugovori_GetZagData", "PopulateGridNormativiZag", "PopulateGridSchZagByte", "PopulateGridSchSta", "FaktureSch_LoadZag", "FaktureSch_LoadSta", "FaktureSch_Grid", "DeleteSchZag", "DeleteSchSta"}
 
     ''' <summary>The answer of an automatic invoices' template operation, or Nothing for any other operation.</summary>
     Private Function Alati(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
@@ -106,6 +107,14 @@ Partial Public Class Store
                         For Each k In {"P_NAZIV", "P_ULICA", "P_ZIP", "P_JIB", "P_DIREKTOR"}.Where(Function(x) p IsNot Nothing AndAlso p.Table.Columns.Contains(x))
                             t.Rows(t.Rows.Count - 1)(k) = p(k)
                         Next
+                    Next
+                    pogled.Tables.Add(t)
+                Case "PopulateGridNormativiZag"
+                    ' The norms of a kind (ID: the norms 0, the splits 1 of the tools page), as kept (family ZagNormativi).
+                    Dim normativi = Kept(firma, "ZagNormativi", False)
+                    Dim t = normativi.Tables(0).Clone()
+                    For Each r In normativi.Tables(0).Select("NOZ_VRSTA = " & CInt(vrijednost("ID")))
+                        t.ImportRow(r)
                     Next
                     pogled.Tables.Add(t)
                 Case "FaktureSch_Grid"

@@ -63,7 +63,7 @@ Public Class JobsAlatiTests
         Dim cp As New classPartneri()
         cp.SnimiAsync(True, p)
         classArtikal.QueueArtikli(1)
-        For Each a In {({"A1", "Mlijeko", "l"}), ({"A2", "Hljeb", "kom"})}
+        For Each a In {({"A1", "Mlijeko", "l"}), ({"A2", "Hljeb", "kom"}), ({"A3", "Kutija", "kom"})}
             Dim r = classArtikal.cacheArtikli.NewRow()
             r("ART_SIFRA") = a(0) : r("ART_NAZIV") = a(1) : r("ART_JM") = a(2) : r("ART_GRUPA") = 1 : r("ART_TARIFA") = "E" : r("ART_VRSTA") = 0 : r("ART_AKTIVNO") = True
             Using c As New classArtikal
@@ -264,6 +264,55 @@ Public Class JobsAlatiTests
                 Assert.Contains("Kupac d.o.o.", r.lblTekstTopRich.Html)
             End Using
         End Using
+    End Sub
+
+    ' The splits (ALRascjepi -> NormativiForm(1)): titled as the tools page's work orders, a header without product is
+    ' refused, a split of A1 into A2 and A3 is saved; the reopened screen reads it back, and the production page's norms
+    ' (the same screen of kind 0, btnPRONormativi) do not list it.
+    <Fact>
+    Public Sub SplitsSaveAProductWithTwoPartsThatTheNormsOfProductionDoNotList()
+        Sifre()
+        Dim staro = GL_PRO
+        GL_PRO = 1
+        Try
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim n = Pokreni(Of NormativiForm)(f, f.rpALATI, f.ALRascjepi)
+                Assert.Equal(LR(2559, -1) & " (" & LR(1365, -1) & ")", n.Text)
+                Assert.True(SacekajDok(Function() n.GCZag.DataSource IsNot Nothing))
+                Assert.Equal(0, n.GVZag.RowCount)
+                Klik(n.btnNovoZaglavlje)
+                Assert.Equal(1, ZatvoriPoruke(Sub() Klik(n.btnSnimiZag)))
+                Assert.True(Unesi(n.txtSifra2, "A1"))
+                Dim poruke = TekstoviPoruka(Sub() Klik(n.btnSnimiZag))
+                Assert.True(poruke.Count = 0, String.Join(Environment.NewLine, poruke))
+                Assert.True(SacekajDok(Function() n.GVZag.RowCount = 1 AndAlso CInt(n.GVZag.GetFocusedRowCellValue(n.colNOZ_ID)) > 0))
+                Klik(n.btnNovaStavka)
+                For Each st In {({"A2", 0.6D}), ({"A3", 0.4D})}
+                    Assert.True(Unesi(n.txtSifra, st(0)))
+                    n.ceKolicina.EditValue = st(1)
+                    poruke = TekstoviPoruka(Sub() Klik(n.btnSnimiSta))
+                    Assert.True(poruke.Count = 0, String.Join(Environment.NewLine, poruke))
+                Next
+                Klik(n.btnOtkaziSta)
+                Sacekaj(10)
+                n.Close()
+                n = Pokreni(Of NormativiForm)(f, f.rpALATI, f.ALRascjepi)
+                Assert.True(SacekajDok(Function() n.GVZag.RowCount = 1))
+                Assert.Equal("A1", n.GVZag.GetFocusedRowCellValue(n.colNOZ_SIFRA))
+                Assert.True(SacekajDok(Function() n.GVSta.RowCount = 2))
+                Assert.Equal({"A2", "A3"}, Enumerable.Range(0, 2).Select(Function(i) CStr(n.GVSta.GetRowCellValue(i, n.colNOS_SIFRA))).OrderBy(Function(x) x).ToArray())
+                n.Close()
+                n = Pokreni(Of NormativiForm)(f, f.rpPRO, f.btnPRONormativi)
+                Assert.Equal(LR(1917, -1), n.Text)
+                Assert.True(SacekajDok(Function() n.GCZag.DataSource IsNot Nothing))
+                Sacekaj(5)
+                Assert.Equal(0, n.GVZag.RowCount)
+                n.Close()
+            End Using
+        Finally
+            GL_PRO = staro
+        End Try
     End Sub
 
     <Fact>
