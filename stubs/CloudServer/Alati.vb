@@ -5,10 +5,11 @@
 ' template's lines, FaktureSch_LoadZag / _LoadSta one template (its schedule as job_sch) or line; CloudRM FaktureSch_Grid
 ' lists the templates' scheduled jobs (the automatic invoices' overview). A contract's print data (CloudAlati
 ' Ugovori_GetZagData): its kept header (family TenderiZag) with its partner's card. The norms' list (CloudRMServisi
-' PopulateGridNormativiZag) of the kind sent.
+' PopulateGridNormativiZag) of the kind sent. The document manager's list of the uploaded documents (CloudDocumentManager
+' ListByIndexTable, _ByFolder), their descriptions (UpdateOpis) and deletes.
 Partial Public Class Store
 
-    Private Shared ReadOnly Sabloni As String() = {"Ugovori_GetZagData", "PopulateGridNormativiZag", "PopulateGridSchZagByte", "PopulateGridSchSta", "FaktureSch_LoadZag", "FaktureSch_LoadSta", "FaktureSch_Grid", "DeleteSchZag", "DeleteSchSta"}
+    Private Shared ReadOnly Sabloni As String() = {"UploadDocument", "ListByIndexTable", "ListByIndexTableByFolder", "DeleteDocument", "UpdateOpis", "Ugovori_GetZagData", "PopulateGridNormativiZag", "PopulateGridSchZagByte", "PopulateGridSchSta", "FaktureSch_LoadZag", "FaktureSch_LoadSta", "FaktureSch_Grid", "DeleteSchZag", "DeleteSchSta"}
 
     ''' <summary>The answer of an automatic invoices' template operation, or Nothing for any other operation.</summary>
     Private Function Alati(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
@@ -64,6 +65,28 @@ Partial Public Class Store
                     Next
                     Return Odgovor(op, New Dictionary(Of String, Object) From {{"brojObrisanih", brisani.Count}, {"sOdgovor", ""}})
             End Select
+            ' The document manager's list: a row for each uploaded document (its bytes are kept by Store.vb), its name apart
+            ' from its extension as the list shows them joined; a delete takes the row and the bytes.
+            Dim dokumenti = Kept(firma, "Dokumenti", True)
+            If dokumenti.Tables.Count = 0 Then
+                Dim t = dokumenti.Tables.Add("tblDokumenti")
+                t.Columns.Add("ID", GetType(Integer)) : t.Columns.Add("Folder") : t.Columns.Add("Naziv") : t.Columns.Add("Ekstenzija") : t.Columns.Add("Opis") : t.Columns.Add("Velicina", GetType(Decimal))
+            End If
+            Dim dok = dokumenti.Tables(0)
+            Dim ovaj = Function() dok.Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) Convert.ToString(r("Folder")) = Convert.ToString(vrijednost("SubFolder")) AndAlso Convert.ToString(r("Naziv")) & Convert.ToString(r("Ekstenzija")) = Convert.ToString(vrijednost("FileName")))
+            Select Case op.Name
+                Case "UploadDocument"
+                    Dim r = ovaj()
+                    If r IsNot Nothing Then dok.Rows.Remove(r)
+                    Dim ime = Convert.ToString(vrijednost("FileName"))
+                    dok.Rows.Add(NajveciId(dokumenti) + 1, vrijednost("SubFolder"), IO.Path.GetFileNameWithoutExtension(ime), IO.Path.GetExtension(ime), vrijednost("Opis"), CType(vrijednost("Doc"), Byte()).Length)
+                    Return New Dictionary(Of String, Object) From {{"", ""}}
+                Case "DeleteDocument", "UpdateOpis"
+                    Dim r = ovaj()
+                    If r IsNot Nothing AndAlso op.Name = "UpdateOpis" Then r("Opis") = vrijednost("NoviText")
+                    If r IsNot Nothing AndAlso op.Name = "DeleteDocument" Then dok.Rows.Remove(r) : _dokumenti.Remove(firma & "|" & Convert.ToString(vrijednost("SubFolder")) & "/" & Convert.ToString(vrijednost("FileName")))
+                    Return New Dictionary(Of String, Object) From {{"", If(r Is Nothing, "ERROR:" & Convert.ToString(vrijednost("FileName")), "")}}
+            End Select
             Dim pogled As New DataSet("SCH")
             Select Case op.Name
                 Case "PopulateGridSchZagByte"
@@ -93,6 +116,12 @@ Partial Public Class Store
                         j.Rows.Add(sch.Select("RMZ_ID = " & CInt(r(0))).Select(Function(x) x("job_sch")).FirstOrDefault())
                     Next
                     pogled.Tables.Add(t) : pogled.Tables.Add(j)
+                Case "ListByIndexTable", "ListByIndexTableByFolder"
+                    Dim t = dok.Clone()
+                    For Each r As DataRow In dok.Rows
+                        If op.Name = "ListByIndexTable" OrElse Convert.ToString(r("Folder")) = Convert.ToString(vrijednost("Folder")) Then t.ImportRow(r)
+                    Next
+                    pogled.Tables.Add(t)
                 Case "Ugovori_GetZagData"
                     ' A contract's print data: its kept header with its partner's card (P_..., the city's name G_GRADIME).
                     Dim ugovori = Kept(firma, "TenderiZag", False)

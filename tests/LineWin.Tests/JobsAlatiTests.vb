@@ -315,6 +315,74 @@ Public Class JobsAlatiTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Runs the call; the file dialog it opens (the document manager's OpenDLG) gets the file's path and its Open button
+    ''' as a person picks the file, each message box is closed; gives the message boxes' texts.
+    ''' </summary>
+    Private Shared Function IzaberiDatoteku(ByVal putanja As String, ByVal poziv As Action) As List(Of String)
+        Dim poruke As New List(Of String)
+        Dim polje = Function(ime As String) CType(GetType(FileDialog).GetField(ime, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(classDocumentManager.OpenDLG), Control)
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim m = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal)
+                                   If m Is Nothing Then Exit Sub
+                                   If classDocumentManager.OpenDLG IsNot Nothing AndAlso polje("fileNameComboBox").FindForm() Is m Then
+                                       polje("fileNameComboBox").Text = putanja
+                                       CType(polje("openSaveButton"), Button).PerformClick()
+                                   Else
+                                       poruke.Add(String.Join(" | ", m.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) CStr(x.GetValue(m)))))
+                                       m.Close()
+                                   End If
+                               End Sub
+            t.Start()
+            poziv()
+            t.Stop()
+        End Using
+        Return poruke
+    End Function
+
+    ' The document manager (ALDocumnetManager -> DocumentManager): two files uploaded into the contracts' folder, a file of a
+    ' type it refuses (.exe) warned of; the folder lists both, one is deleted (the question answered yes); the reopened
+    ' screen lists the one left, whose bytes come back as uploaded.
+    <Fact>
+    Public Sub DocumentManagerUploadsTwoFilesRefusesAnExeAndDeletesOne()
+        Dim folder = Path.Combine(Path.GetTempPath(), "JobsAlatiDok_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        File.WriteAllText(Path.Combine(folder, "ugovor.txt"), "Ugovor o isporuci")
+        File.WriteAllText(Path.Combine(folder, "cijene.csv"), "A1;10" & vbCrLf & "A2;5")
+        File.WriteAllText(Path.Combine(folder, "alat.exe"), "MZ")
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim d = Pokreni(Of DocumentManager)(f, f.rpALATI, f.ALDocumnetManager)
+            Dim u = d.Handle
+            For i = 1 To 20
+                If Convert.ToString(d.TLV.FocusedNode.GetValue("Direktorij")) = "Ugovori" Then Exit For
+                d.TLV.MoveNext()
+            Next
+            Assert.Equal("Ugovori", d.IzabraniFolder())
+            Assert.Equal(0, d.GView.RowCount)
+            For Each ime In {"ugovor.txt", "cijene.csv"}
+                Dim poruke = IzaberiDatoteku(Path.Combine(folder, ime), Sub() Klik(d.btnUpload))
+                Assert.True(poruke.Count = 0, String.Join(Environment.NewLine, poruke))
+            Next
+            Assert.Equal(1, IzaberiDatoteku(Path.Combine(folder, "alat.exe"), Sub() Klik(d.btnUpload)).Count)
+            Assert.Equal({"cijene.csv", "ugovor.txt"}, Enumerable.Range(0, d.GView.RowCount).Select(Function(i) CStr(d.GView.GetRowCellValue(i, d.colNaziv))).OrderBy(Function(x) x).ToArray())
+            d.GView.FocusedRowHandle = d.GView.LocateByValue(0, d.colNaziv, "cijene.csv")
+            Assert.Equal(1, Odgovori(Sub() Klik(d.btnBrisi)).Count)
+            Assert.Equal(1, d.GView.RowCount)
+            d.Close()
+            d = Pokreni(Of DocumentManager)(f, f.rpALATI, f.ALDocumnetManager)
+            For i = 1 To 20
+                If Convert.ToString(d.TLV.FocusedNode.GetValue("Direktorij")) = "Ugovori" Then Exit For
+                d.TLV.MoveNext()
+            Next
+            Assert.Equal(1, d.GView.RowCount)
+            Assert.Equal("ugovor.txt", d.GView.GetRowCellValue(0, d.colNaziv))
+            Assert.Equal("Ugovor o isporuci", Text.Encoding.UTF8.GetString(classDocumentManager.DownloadDocument("Ugovori/ugovor.txt")))
+            d.Close()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub Proba()
         Dim log As New Text.StringBuilder
