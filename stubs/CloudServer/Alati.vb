@@ -6,10 +6,11 @@
 ' lists the templates' scheduled jobs (the automatic invoices' overview). A contract's print data (CloudAlati
 ' Ugovori_GetZagData): its kept header (family TenderiZag) with its partner's card. The norms' list (CloudRMServisi
 ' PopulateGridNormativiZag) of the kind sent. The document manager's list of the uploaded documents (CloudDocumentManager
-' ListByIndexTable, _ByFolder), their descriptions (UpdateOpis) and deletes.
+' ListByIndexTable, _ByFolder), their descriptions (UpdateOpis) and deletes. The FEFO book (CloudAlati ROK_PopulateFAZ,
+' ROK_PopulateSTA, ROK_Update): the kept goods documents of a warehouse and month, their lines and expiry dates.
 Partial Public Class Store
 
-    Private Shared ReadOnly Sabloni As String() = {"UploadDocument", "ListByIndexTable", "ListByIndexTableByFolder", "DeleteDocument", "UpdateOpis", "Ugovori_GetZagData", "PopulateGridNormativiZag", "PopulateGridSchZagByte", "PopulateGridSchSta", "FaktureSch_LoadZag", "FaktureSch_LoadSta", "FaktureSch_Grid", "DeleteSchZag", "DeleteSchSta"}
+    Private Shared ReadOnly Sabloni As String() = {"ROK_PopulateFAZ", "ROK_PopulateSTA", "ROK_Update", "UploadDocument", "ListByIndexTable", "ListByIndexTableByFolder", "DeleteDocument", "UpdateOpis", "Ugovori_GetZagData", "PopulateGridNormativiZag", "PopulateGridSchZagByte", "PopulateGridSchSta", "FaktureSch_LoadZag", "FaktureSch_LoadSta", "FaktureSch_Grid", "DeleteSchZag", "DeleteSchSta"}
 
     ''' <summary>The answer of an automatic invoices' template operation, or Nothing for any other operation.</summary>
     Private Function Alati(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
@@ -87,6 +88,13 @@ Partial Public Class Store
                     If r IsNot Nothing AndAlso op.Name = "DeleteDocument" Then dok.Rows.Remove(r) : _dokumenti.Remove(firma & "|" & Convert.ToString(vrijednost("SubFolder")) & "/" & Convert.ToString(vrijednost("FileName")))
                     Return New Dictionary(Of String, Object) From {{"", If(r Is Nothing, "ERROR:" & Convert.ToString(vrijednost("FileName")), "")}}
             End Select
+            ' The FEFO book: the goods documents that Roba.vb keeps, of a warehouse and month, their lines with the expiry (RMS_ROK).
+            Dim robno = Kept(firma, "Robno", True)
+            If op.Name = "ROK_Update" Then
+                Dim red = RobnaTabela(robno, "tblRMSta").Select("RMS_ID = " & CInt(vrijednost("StaID"))).FirstOrDefault()
+                If red IsNot Nothing Then red("RMS_ROK") = vrijednost("ROK")
+                Return New Dictionary(Of String, Object) From {{"", If(red Is Nothing, "ID " & Convert.ToString(vrijednost("StaID")), "")}}
+            End If
             Dim pogled As New DataSet("SCH")
             Select Case op.Name
                 Case "PopulateGridSchZagByte"
@@ -116,6 +124,27 @@ Partial Public Class Store
                         j.Rows.Add(sch.Select("RMZ_ID = " & CInt(r(0))).Select(Function(x) x("job_sch")).FirstOrDefault())
                     Next
                     pogled.Tables.Add(t) : pogled.Tables.Add(j)
+                Case "ROK_PopulateFAZ"
+                    Dim t = pogled.Tables.Add("FAZ")
+                    For Each k In {"FAZID", "FAZVD", "FAZDOK", "FAZDATDOK", "FAZPARTNER", "FAZVDID"}
+                        t.Columns.Add(k, If(k = "FAZDATDOK", GetType(Date), If(k = "FAZID" OrElse k = "FAZVDID", GetType(Integer), GetType(String))))
+                    Next
+                    For Each r As DataRow In RobnaTabela(robno, "tblRMZag").Rows
+                        If Convert.ToString(r("RMZ_SKLADISTE")) <> Convert.ToString(vrijednost("Skladiste")) OrElse IsDBNull(r("RMZ_DATDOK")) Then Continue For
+                        Dim datum = CDate(r("RMZ_DATDOK"))
+                        If datum.Year <> CInt(vrijednost("Godina")) OrElse datum.Month <> CInt(vrijednost("Mjesec")) Then Continue For
+                        t.Rows.Add(r("RMZ_ID"), Convert.ToString(r("RMZ_VD")), r("RMZ_DOK"), datum, NazivPartnera(firma, r("RMZ_PARTNER")), r("RMZ_VD"))
+                    Next
+                Case "ROK_PopulateSTA"
+                    Dim t = pogled.Tables.Add("STA")
+                    For Each k In {"STAID", "STASIFRA", "STANAZIV", "STAJM", "STAULAZ", "STAIZLAZ", "STAROK"}
+                        t.Columns.Add(k, If(k = "STAID", GetType(Integer), If(k = "STAULAZ" OrElse k = "STAIZLAZ", GetType(Decimal), GetType(String))))
+                    Next
+                    Dim artikli = Kept(firma, "Artikli", False)
+                    For Each r In RobnaTabela(robno, "tblRMSta").Select("RMZ_ID = " & CInt(vrijednost("FAZID")))
+                        Dim a = If(artikli Is Nothing OrElse artikli.Tables.Count = 0, Nothing, artikli.Tables(0).Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("ART_SIFRA")) = Convert.ToString(r("RMS_SIFRA"))))
+                        t.Rows.Add(r("RMS_ID"), r("RMS_SIFRA"), If(a Is Nothing, "", a("ART_NAZIV")), If(a Is Nothing, "", a("ART_JM")), r("RMS_ULAZ"), r("RMS_IZLAZ"), r("RMS_ROK"))
+                    Next
                 Case "ListByIndexTable", "ListByIndexTableByFolder"
                     Dim t = dok.Clone()
                     For Each r As DataRow In dok.Rows

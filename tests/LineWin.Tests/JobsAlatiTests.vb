@@ -383,28 +383,63 @@ Public Class JobsAlatiTests
         End Using
     End Sub
 
+    ' The FEFO book (btnALKnjigaRokova -> KnjigaRokovaForm): a wholesale invoice of two lines, entered on its own screen as
+    ' the VP page's test does, is listed for its warehouse and month with its lines; the first line gets an expiry date
+    ' (KnjigaRokovaSingle), which the reopened book reads back.
     <Fact>
-    Public Sub Proba()
-        Dim log As New Text.StringBuilder
-        Using f As New MainForm
-            Dim stavke = {f.ALAutoFakture, f.ALAutoTemplate, f.ALDocumnetManager, f.ALCjeneDobavljaca, f.ALEvidencije, f.ALIsporuke, f.ALOtplatniPlanovi, f.ALRascjepi, f.ALKontole_UprisjecenjeNC, f.ALKontole_UplateMP, f.ALKontole_FaktPred, f.ALKontroleRM_GK, f.ALKontrola_Robno, f.ALKontole_Cijene, f.btnALKnjigaRokova}
-            For Each s In stavke
-                Try
-                    Dim poruke = TekstoviPoruka(Sub() KlikniMeni(f, f.rpALATI, s))
-                    Dim m = f.MdiChildren.LastOrDefault()
-                    log.AppendLine(s.Name & " -> " & If(m Is Nothing, "-", m.GetType().Name) & " " & String.Join(";", poruke))
-                    If m IsNot Nothing Then
-                        poruke = TekstoviPoruka(Sub() Ucitaj(m))
-                        Sacekaj(20)
-                        log.AppendLine("   load: " & String.Join(";", poruke))
-                        m.Close()
-                    End If
-                Catch ex As Exception
-                    log.AppendLine(s.Name & " EX " & ex.ToString())
-                End Try
-            Next
-        End Using
-        IO.File.WriteAllText("/tmp/al/proba.txt", log.ToString())
+    Public Sub FefoBookListsTheMonthsInvoiceAndKeepsALinesExpiryDate()
+        Sifre()
+        Dim staro = GL_PRO
+        GL_PRO = 1
+        Try
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim fak = Otvori(Of FaktureForm)(f, f.rpVP, f.btnVPFakture)
+                Dim hf = fak.Handle
+                Ucitaj(fak)
+                Assert.True(SacekajDok(Function() fak.GCZag.DataSource IsNot Nothing))
+                Klik(fak.btnNovoZaglavlje)
+                ZatvoriPoruke(Sub() Unesi(fak.txtKupac, "K1"))
+                Unesi(fak.txtKontoPar, "2110")
+                Unesi(fak.txtObrJed, "1")
+                Klik(fak.btnSnimiZag)
+                Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID)) > 0))
+                Klik(fak.btnNovaStavka)
+                For Each st In {({"A1", 2D, 10D}), ({"A2", 3D, 5D})}
+                    Assert.True(Unesi(fak.txtSifra, CStr(st(0))))
+                    Assert.True(SacekajDok(Function() IsNumeric(fak.lblSkladRaspolozivo.Text)))
+                    fak.ceKolicina.EditValue = st(1)
+                    Unesi(fak.ceKolicina, CStr(st(1)))
+                    fak.ceVPC.EditValue = st(2)
+                    Unesi(fak.ceVPC, CStr(st(2)))
+                    Odgovori(Sub() Klik(fak.btnSnimiSta))
+                Next
+                Assert.True(SacekajDok(Function() fak.GVSta.RowCount = 2 AndAlso Enumerable.Range(0, 2).All(Function(i) CInt(fak.GVSta.GetRowCellValue(i, fak.colRMS_ID)) > 0)))
+                Klik(fak.btnOtkaziSta)
+                Sacekaj(10)
+                ZatvoriPoruke(Sub() fak.Close())
+                Dim k = Pokreni(Of KnjigaRokovaForm)(f, f.rpALATI, f.btnALKnjigaRokova)
+                Assert.Equal(1, k.GVFAZ.RowCount)
+                Assert.Equal("000001", k.GVFAZ.GetRowCellValue(0, k.colFAZDOK))
+                Assert.Equal("Kupac d.o.o.", k.GVFAZ.GetRowCellValue(0, k.colFAZPARTNER))
+                Assert.Equal(2, k.GVSTA.RowCount)
+                Assert.Equal({"A1|2", "A2|3"}, Enumerable.Range(0, 2).Select(Function(i) k.GVSTA.GetRowCellValue(i, k.colSTASIFRA) & "|" & CDec(k.GVSTA.GetRowCellValue(i, k.colStAIZLAZ))).OrderBy(Function(x) x).ToArray())
+                k.GVSTA.FocusedRowHandle = k.GVSTA.LocateByValue(0, k.colSTASIFRA, "A1")
+                Klik(k.cmdModify)
+                Dim r = Application.OpenForms.OfType(Of KnjigaRokovaSingle)().Single()
+                Dim rok = New Date(Today.Year + 1, 6, 30)
+                r.dtRok.EditValue = rok
+                Klik(r.btnSnimi)
+                Assert.Equal(FormatDateTime(rok, DateFormat.ShortDate), k.GVSTA.GetRowCellValue(k.GVSTA.FocusedRowHandle, k.colSTAROK))
+                k.Close()
+                k = Pokreni(Of KnjigaRokovaForm)(f, f.rpALATI, f.btnALKnjigaRokova)
+                Assert.Equal(FormatDateTime(rok, DateFormat.ShortDate), k.GVSTA.GetRowCellValue(k.GVSTA.LocateByValue(0, k.colSTASIFRA, "A1"), k.colSTAROK))
+                Assert.Equal("", NullToPrazno(k.GVSTA.GetRowCellValue(k.GVSTA.LocateByValue(0, k.colSTASIFRA, "A2"), k.colSTAROK)))
+                k.Close()
+            End Using
+        Finally
+            GL_PRO = staro
+        End Try
     End Sub
 
 End Class
