@@ -189,9 +189,9 @@ Public Class FaktureSCHForm
 
                     ' Field 9 is the run time as HHMMSS, whose leading zero may be missing (the
                     ' save builds the hour unpadded), so it is left-padded to six digits first:
-                    ' 93005 becomes 093005 and is read as 09:30:05. The date part is only a
-                    ' carrier; the editor takes the time of day.
-                    vrijemeIzvrsavanja.Time = CDate(CStr(#12/30/1899#) + " " + tempString.Substring(0, 2) + ":" + tempString.Substring(2, 2) + ":" + tempString.Substring(4, 2))
+                    ' 93005 becomes 093005 and is read as 09:30:05. The editor takes the time of day
+                    ' (CStr(#12/30/1899#) gives a time alone, and a second time after it did not convert).
+                    vrijemeIzvrsavanja.Time = CDate(tempString.Substring(0, 2) + ":" + tempString.Substring(2, 2) + ":" + tempString.Substring(4, 2))
 
                     tempString = drazdvojenstringarray(7).ToString
 

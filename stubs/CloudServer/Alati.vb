@@ -3,14 +3,14 @@
 ' fields), kept as rows of tblRMZag / tblRMSta / tblSCH of the family "SCH"; CloudRM4 PopulateGridSchZagByte gives the
 ' templates of a warehouse (with a line of the code asked for, if one is) with their partner's name, PopulateGridSchSta a
 ' template's lines, FaktureSch_LoadZag / _LoadSta one template (its schedule as job_sch) or line; CloudRM FaktureSch_Grid
-' lists the templates' scheduled jobs (the automatic invoices' overview). A contract's print data (CloudAlati
+' lists the templates' scheduled jobs (the automatic invoices' overview), LoadJobByID / SaveJob read and change one. A contract's print data (CloudAlati
 ' Ugovori_GetZagData): its kept header (family TenderiZag) with its partner's card. The norms' list (CloudRMServisi
 ' PopulateGridNormativiZag) of the kind sent. The document manager's list of the uploaded documents (CloudDocumentManager
 ' ListByIndexTable, _ByFolder), their descriptions (UpdateOpis) and deletes. The FEFO book (CloudAlati ROK_PopulateFAZ,
 ' ROK_PopulateSTA, ROK_Update): the kept goods documents of a warehouse and month, their lines and expiry dates.
 Partial Public Class Store
 
-    Private Shared ReadOnly Sabloni As String() = {"ROK_PopulateFAZ", "ROK_PopulateSTA", "ROK_Update", "UploadDocument", "ListByIndexTable", "ListByIndexTableByFolder", "DeleteDocument", "UpdateOpis", "Ugovori_GetZagData", "PopulateGridNormativiZag", "PopulateGridSchZagByte", "PopulateGridSchSta", "FaktureSch_LoadZag", "FaktureSch_LoadSta", "FaktureSch_Grid", "DeleteSchZag", "DeleteSchSta"}
+    Private Shared ReadOnly Sabloni As String() = {"LoadJobByID", "SaveJob", "ROK_PopulateFAZ", "ROK_PopulateSTA", "ROK_Update", "UploadDocument", "ListByIndexTable", "ListByIndexTableByFolder", "DeleteDocument", "UpdateOpis", "Ugovori_GetZagData", "PopulateGridNormativiZag", "PopulateGridSchZagByte", "PopulateGridSchSta", "FaktureSch_LoadZag", "FaktureSch_LoadSta", "FaktureSch_Grid", "DeleteSchZag", "DeleteSchSta"}
 
     ''' <summary>The answer of an automatic invoices' template operation, or Nothing for any other operation.</summary>
     Private Function Alati(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
@@ -94,6 +94,15 @@ Partial Public Class Store
                 Dim red = RobnaTabela(robno, "tblRMSta").Select("RMS_ID = " & CInt(vrijednost("StaID"))).FirstOrDefault()
                 If red IsNot Nothing Then red("RMS_ROK") = vrijednost("ROK")
                 Return New Dictionary(Of String, Object) From {{"", If(red Is Nothing, "ID " & Convert.ToString(vrijednost("StaID")), "")}}
+            End If
+            ' A template's job as the schedule editor (FaktureSCHForm) reads and saves it: the fields of job_sch, its id last.
+            If op.Name = "LoadJobByID" Then Return New Dictionary(Of String, Object) From {{"", sch.Select("RMZ_ID = " & CInt(vrijednost("FazID"))).Select(Function(x) Convert.ToString(x("job_sch"))).FirstOrDefault()}}
+            If op.Name = "SaveJob" Then
+                Dim s = sch.Select("RMZ_ID = " & CInt(vrijednost("SCH_FAZID"))).FirstOrDefault()
+                If s Is Nothing Then Return New Dictionary(Of String, Object) From {{"", "ERROR:" & Convert.ToString(vrijednost("SCH_FAZID"))}}
+                s("job_sch") = String.Join("|", {"enabled", "freq_type", "freq_interval", "freq_subday_type", "freq_subday_interval", "freq_relative_interval", "freq_recurrence_factor", "active_start_date", "active_end_date", "active_start_time", "active_end_time", "JOB_ID"}.Select(Function(k) Convert.ToString(vrijednost(k))))
+                s("job_id") = Convert.ToString(vrijednost("JOB_ID")) : s("SCH_ENABLED") = Convert.ToString(vrijednost("enabled")) = "1"
+                Return New Dictionary(Of String, Object) From {{"", ""}}
             End If
             Dim pogled As New DataSet("SCH")
             Select Case op.Name

@@ -124,7 +124,7 @@ Public Class JobsAlatiTests
     ' The automatic invoices' template (ALAutoTemplate -> FaktureSchedule) of the wholesale warehouse: a header without
     ' buyer is refused, the header with buyer, account and unit is saved with its schedule (daily, enabled), two lines
     ' are saved; a new screen reads the template and its lines back, and the automatic invoices' overview (ALAutoFakture
-    ' -> AutoFakturePregledForm) lists the template's job with its buyer, enabled.
+    ' -> AutoFakturePregledForm) lists the template's job with its buyer, enabled; its schedule editor switches it off.
     <Fact>
     Public Sub AutomaticInvoiceTemplateSavesAHeaderWithTwoLinesThatTheOverviewLists()
         Sifre()
@@ -143,6 +143,9 @@ Public Class JobsAlatiTests
             ZatvoriPoruke(Sub() Unesi(s.txtKupac, "K1"))
             Unesi(s.txtKontoPar, "2110")
             Unesi(s.txtObrJed, "1")
+            ' From 3 March next year (a day the schedule editor's dd/MM text reads the same in any culture), without end.
+            s.deDatumOd.EditValue = New Date(Today.Year + 1, 3, 3)
+            s.ceBezKrajnjegDatuma.Checked = True
             poruke = TekstoviPoruka(Sub() Klik(s.btnSnimiZag))
             Assert.True(poruke.Count = 0, String.Join(Environment.NewLine, poruke))
             Assert.True(SacekajDok(Function() s.GVZag.RowCount = 1 AndAlso CInt(s.GVZag.GetFocusedRowCellValue(s.colRMZ_ID)) > 0))
@@ -170,6 +173,28 @@ Public Class JobsAlatiTests
             Assert.Equal(1, a.GView.RowCount)
             Assert.Equal("Kupac d.o.o.", a.GView.GetRowCellValue(0, a.colP_NAZIV))
             Assert.Equal(True, a.GView.GetRowCellValue(0, a.colSCH_ENABLED))
+            ' The job's schedule editor (Izmjeni -> FaktureSCHForm) reads the template's schedule; switched off and saved.
+            Dim uredjeno As Boolean = False
+            Dim gotovo As Boolean = False
+            Using t As New Timer With {.Interval = 100}
+                AddHandler t.Tick, Sub()
+                                       Dim e = Application.OpenForms.OfType(Of FaktureSCHForm)().FirstOrDefault()
+                                       If e Is Nothing OrElse Not e.Visible OrElse gotovo Then Exit Sub
+                                       gotovo = True
+                                       uredjeno = e.ceOmogucen.Checked
+                                       e.ceOmogucen.Checked = False
+                                       Klik(e.btnSnimi)
+                                       If e.DialogResult <> DialogResult.OK Then e.Close()
+                                   End Sub
+                t.Start()
+                Klik(a.btnIzmjeni)
+                t.Stop()
+            End Using
+            Assert.True(uredjeno)
+            Assert.Equal(False, a.GView.GetRowCellValue(0, a.colSCH_ENABLED))
+            a.Close()
+            a = Pokreni(Of AutoFakturePregledForm)(f, f.rpALATI, f.ALAutoFakture)
+            Assert.Equal(False, a.GView.GetRowCellValue(0, a.colSCH_ENABLED))
             a.Close()
         End Using
     End Sub
