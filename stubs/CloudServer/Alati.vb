@@ -74,6 +74,8 @@ Partial Public Class Store
                 t.Columns.Add("ID", GetType(Integer)) : t.Columns.Add("Folder") : t.Columns.Add("Naziv") : t.Columns.Add("Ekstenzija") : t.Columns.Add("Opis") : t.Columns.Add("Velicina", GetType(Decimal))
             End If
             Dim dok = dokumenti.Tables(0)
+            ' While none is uploaded, the lists are answered as any other read (a seed of the family's own).
+            If op.Name.StartsWith("ListByIndexTable") AndAlso dok.Rows.Count = 0 Then Return Nothing
             Dim ovaj = Function() dok.Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) Convert.ToString(r("Folder")) = Convert.ToString(vrijednost("SubFolder")) AndAlso Convert.ToString(r("Naziv")) & Convert.ToString(r("Ekstenzija")) = Convert.ToString(vrijednost("FileName")))
             Select Case op.Name
                 Case "UploadDocument"
@@ -86,7 +88,7 @@ Partial Public Class Store
                     Dim r = ovaj()
                     If r IsNot Nothing AndAlso op.Name = "UpdateOpis" Then r("Opis") = vrijednost("NoviText")
                     If r IsNot Nothing AndAlso op.Name = "DeleteDocument" Then dok.Rows.Remove(r) : _dokumenti.Remove(firma & "|" & Convert.ToString(vrijednost("SubFolder")) & "/" & Convert.ToString(vrijednost("FileName")))
-                    Return New Dictionary(Of String, Object) From {{"", If(r Is Nothing, "ERROR:" & Convert.ToString(vrijednost("FileName")), "")}}
+                    Return New Dictionary(Of String, Object) From {{"", ""}}
             End Select
             ' The FEFO book: the goods documents that Roba.vb keeps, of a warehouse and month, their lines with the expiry (RMS_ROK).
             Dim robno = Kept(firma, "Robno", True)
