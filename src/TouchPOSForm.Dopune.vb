@@ -254,6 +254,109 @@ Partial Public Class TouchPOSForm
 #End Region
 
 #Region "Handlers"
+    ''' <summary>
+    ''' The till at its start: whether it works on a local SQL Server (CitanjeLokalnogSQLServera), the store and
+    ''' its cards and an empty bill (ParametriCallBack), the fiscal device's state, the walk-in buyer and the
+    ''' waiters' panel.
+    ''' </summary>
+    Private Sub TouchPOSForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        isLoading = True
+        CitanjeLokalnogSQLServera()
+        ParametriCallBack("")
+        ProvjeraFiskalizacije()
+        isLoading = False
+        PostaviPraznogKupca()
+        PostaviPanelRad(False)
+    End Sub
+
+    ''' <summary>
+    ''' The till's store as after a change of its parameters (as POSForm's ParametriProcCallBack reads it): its
+    ''' till and store rows, its kind, the cards of the articles priced in it and an empty bill.
+    ''' </summary>
+    Private Sub ParametriCallBack(ByVal Tekst As String)
+        drSkladPOS = classSklad.cacheSkladPOS.Rows.Find(GetKasa.Skladiste)
+        drProdavnica = classSklad.cacheSklad.Rows.Find(GetKasa.Skladiste)
+        If drSkladPOS IsNot Nothing Then myVS = CType(drSkladPOS("POS_VRSTA_SKLADISTA"), VrsteSkladista)
+        dvArtikala = New DataView(classCjenovnik.PopulateArtikalaViseStavki_LINQ(GetKasa.Skladiste))
+        GCArtikli.DataSource = dvArtikala
+        BindGridRacuna()
+        PostaviIznosRacuna()
+    End Sub
+
+    ''' <summary>The till's parameters (POSFormUpitna, as POSForm opens them, for the same rights); on save the till reads its store again.</summary>
+    Private Sub btnParametri_Click(sender As Object, e As EventArgs) Handles btnParametri.Click
+        If presretniEnterKartice Then Return
+        If GetUser.UserRights(gFirmaGUID).Sistemski = 0 AndAlso GetUser.UserRights(gFirmaGUID).Racuni = 0 Then
+            WarningMessage("Nemate dovoljna prava da otvorite parametre rada!")
+            Exit Sub
+        End If
+        Dim frm As New POSFormUpitna(POSFormUpitna.Pozivalac.POSForma, GetUser.UserRights(gFirmaGUID).Sistemski) With {.SetCallBack = New SetNapomeneDelegat(AddressOf ParametriCallBack)}
+        frm.Show(Me)
+    End Sub
+
+    ''' <summary>A waiter logs on (btnLogon) or off (btnLogOff) with his user name and password (POSFormAdminLogin checks them on the cloud).</summary>
+    Private Sub btnLogon_Click(sender As Object, e As EventArgs) Handles btnLogon.Click, btnLogOff.Click
+        If presretniEnterKartice Then Return
+        prijavaKonobara = (sender Is btnLogon)
+        Using frm As New POSFormAdminLogin With {.SetLogonCallback = New POSAdminLogonDelegat(AddressOf KonobarCallback)}
+            frm.ShowDialog(Me)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' A waiter who logged on gets his button on the waiters' panel (in the look of btnK1); one who logged off
+    ''' loses it. A failed check has shown its message already.
+    ''' </summary>
+    Private Sub KonobarCallback(ByVal logovaniUser As classUser, ByVal sMsg As String)
+        If Not String.IsNullOrEmpty(sMsg) Then Exit Sub
+        If prijavaKonobara Then
+            If mColKonobari.Contains(logovaniUser.UserID) Then Exit Sub
+            mColKonobari.Add(logovaniUser, logovaniUser.UserID)
+            btnK = New DevExpress.XtraEditors.SimpleButton With {.Name = "btnK_" & logovaniUser.UserID, .Tag = logovaniUser.UserID,
+                .Text = logovaniUser.Ime & " " & logovaniUser.Prezime, .Size = btnK1.Size, .Font = btnK1.Font,
+                .Location = New Point(5 + ((mColKonobari.Count - 1) Mod 5) * (btnK1.Width + 6), 5 + ((mColKonobari.Count - 1) \ 5) * (btnK1.Height + 6))}
+            AddHandler btnK.Click, AddressOf btnKonobar_Click
+            pnlKonobariLogovani.Controls.Add(btnK)
+        ElseIf mColKonobari.Contains(logovaniUser.UserID) Then
+            mColKonobari.Remove(logovaniUser.UserID)
+            pnlKonobariLogovani.Controls.RemoveByKey("btnK_" & logovaniUser.UserID)
+            If clKonobar IsNot Nothing AndAlso clKonobar.UserID = logovaniUser.UserID Then clKonobar = Nothing
+        End If
+    End Sub
+
+    ''' <summary>A logged-on waiter's button: the bill is his (clKonobar, shown in lblUser) and the till goes to the work panel.</summary>
+    Private Sub btnKonobar_Click(sender As Object, e As EventArgs)
+        If presretniEnterKartice Then Return
+        clKonobar = mColKonobari(CStr(CType(sender, Control).Tag))
+        lblUser.Text = clKonobar.Ime & " " & clKonobar.Prezime
+        PostaviPanelRad(True)
+    End Sub
+
+    ''' <summary>
+    ''' The fiscal bill of what is on the till's bill: the payment screen on its payment panel (the bill as one
+    ''' receipt), which saves the receipt and prints it on the fiscal device (PlacanjeCallBackBezZatvaranjaNarudzbi);
+    ''' then the next bill starts empty and the till goes back to the waiters.
+    ''' </summary>
+    Private Sub btnPrintFiskalni_Click(sender As Object, e As EventArgs) Handles btnPrintFiskalni.Click
+        If presretniEnterKartice OrElse AdvGrid.RowCount = 0 Then Return
+        trenutniDelegatPrinta = DelegatPrintaEnum.Racun
+        Using TheForm As New TouchPlacanjeForm
+            TheForm.bJedanRacun = True
+            TheForm.myDTJednogRacuna = CType(GCRacun.DataSource, DataTable)
+            TheForm.myVD = CType(20 + myVS, VrsteDokumenata)
+            TheForm.myBrojStola = brojStola
+            TheForm.mySkladiste = GetKasa.Skladiste
+            TheForm.myKasa = GetKasa.Kasa
+            TheForm.myNacin = 3
+            TheForm.mySirinaRacuna = SirinaFiskalnogUredjaja_F(bJeLiAB)
+            TheForm.SetPlacanjeVeciCallback = AddressOf PlacanjeCallBackBezZatvaranjaNarudzbi
+            If TheForm.ShowDialog(Me) <> DialogResult.OK Then Return
+        End Using
+        BindGridRacuna()
+        PostaviIznosRacuna()
+        PostaviPanelRad(False)
+    End Sub
+
     ''' <summary>A click on an article's card puts one piece of it on the bill (DodajStavku refuses an unknown or unpriced article).</summary>
     Private Sub GCArtikli_MouseClick(sender As Object, e As MouseEventArgs) Handles GCArtikli.MouseClick
         If e.Button <> MouseButtons.Left OrElse CView.FocusedRowHandle < 0 Then Exit Sub
