@@ -41,9 +41,10 @@ Public Class JobsKasaTests
                        ds.WriteXml(Path.Combine(folder, If(porodica = "MojaFirma", Path.Combine(Prijava.DemoFirma, porodica), porodica) & ".xml"), XmlWriteMode.IgnoreSchema)
                    End Sub
         pisi("Sklad", "tblSklad", {"SKL_ID", "SKL_NAZIV", "SKL_VRSTA_SKLADISTA", "SKL_AKTIVNO", "SKH_OBRJED", "SKH_NAZIV", "SKH_ADRESA", "SKH_JIB", "SKH_PDV"},
-             {New Object() {2, "Prodavnica 1", 2, 1, "1", "Prodavnica 1", "Glavna 1", "4200000000001", "200000000001"}})
+             {New Object() {2, "Prodavnica 1", 2, 1, "1", "Prodavnica 1", "Glavna 1", "4200000000001", "200000000001"},
+              New Object() {1, "Veleprodaja", 1, 1, "1", "Veleprodaja", "Glavna 1", "4200000000001", "200000000001"}})
         pisi("SkladPOS", "tblSkladPOS", {"SKL_ID", "POS_VRSTA_SKLADISTA", "POS_ENABLEGUEST"}, {New Object() {2, 2, 0}})
-        pisi("SkladUserRights", "tblSkladUserRights", {"SUR_ID", "SUR_USERID", "SUR_SKLADISTE", "SUR_VRSTAPRAVA"}, {New Object() {1, GetUser.UserID, 2, 4}})
+        pisi("SkladUserRights", "tblSkladUserRights", {"SUR_ID", "SUR_USERID", "SUR_SKLADISTE", "SUR_VRSTAPRAVA"}, {New Object() {1, GetUser.UserID, 2, 4}, New Object() {2, GetUser.UserID, 1, 4}})
         pisi("Partneri", "tblPartneri", {"P_SIFRA", "P_NAZIV", "P_TIP", "P_Aktivno"}, {New Object() {"K0", "Kupac gotovinski", "1", 1}})
         pisi("MojaFirma", "MojaFirma", {"FirmaIme", "DomVal", "RTF", "GenerickiPartnerMaloprodaje", "KontoKupacBHFizicko"}, {New Object() {"Firma d.o.o.", "KM", "", "K0", "2110"}})
         pisi("NaciniPlacanja", "tblNaciniPlacanja", {"NP_ID", "NP_NAZIV", "NP_TIP", "NP_AKTIVNO"}, {New Object() {1, "Gotovina", 0, 1}})
@@ -220,6 +221,32 @@ Public Class JobsKasaTests
             InicijalizacijaFiskalnihUredjaja()
             Directory.Delete(folder, True)
         End Try
+    End Sub
+
+    ' MP items that open the wholesale/production screens with the retail kind (their jobs run on the PRO/VP pages'
+    ' tests: JobsProizvodnjaTests, JobsVPProTests): each screen's tree of warehouses lists the retail store 2 only, not
+    ' the wholesale store 1 the user also has a right on (a node -1 is the tree's own head, no store).
+    <Fact>
+    Public Sub RetailItemsOpenTheirScreensOnTheRetailStore()
+        Assert.Equal(0, ZatvoriPoruke(AddressOf Ucitaj))
+        Using f As New MainForm
+            Dim h = f.Handle
+            For Each par In {Tuple.Create(CObj(f.btnMPReversi), GetType(ReversiForm)), Tuple.Create(CObj(f.btnMPCjenovnik), GetType(CjenovnikForm)),
+                             Tuple.Create(CObj(f.btnMPPeriodInventure), GetType(InventurePeriodicneForm))}
+                KlikniMeni(f, f.rpMP, par.Item1)
+                Dim forma = f.MdiChildren.Single()
+                Assert.IsType(par.Item2, forma)
+                ZatvoriPoruke(Sub()
+                                  Ucitana(forma)
+                                  Sacekaj(3)
+                              End Sub)
+                Dim stablo = CType(forma.GetType().GetProperty("TLV", BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Public).GetValue(forma), DevExpress.XtraTreeList.TreeList)
+                Dim skladista = CType(stablo.DataSource, DataView).Cast(Of DataRowView)().Select(Function(r) Convert.ToString(r("SKL_ID"))).Where(Function(x) Val(x) > 0).Distinct().ToArray()
+                Assert.Equal({"2"}, skladista)
+                ZatvoriPoruke(Sub() forma.Close())
+                forma.Dispose()
+            Next
+        End Using
     End Sub
 
 End Class
