@@ -249,4 +249,26 @@ Public Class JobsKasaTests
         End Using
     End Sub
 
+    ' MP "cjenovnik" -> CjenovnikForm (retail): the store's price list has its two articles; a new retail price (with
+    ' tax) of A2 is saved, and the program's reload of the prices has it, A1's unchanged.
+    <Fact>
+    Public Sub RetailPriceListChangesARetailPrice()
+        Assert.Equal(0, ZatvoriPoruke(AddressOf Ucitaj))
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim c = Otvori(Of CjenovnikForm)(f, f.rpMP, f.btnMPCjenovnik)
+            ZatvoriPoruke(Sub() Ucitana(c))
+            Assert.True(SacekajDok(Function() c.GView.RowCount = 2))
+            c.GView.FocusedRowHandle = c.GView.LocateByValue(0, c.colSKC_SIFRA, "A2")
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(c.btnIzmjeni)))
+            Assert.Equal(3D, CDec(c.ceCijenaSa.EditValue))
+            c.ceCijenaSa.EditValue = 3.5D
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(c.btnPrintaj)))
+            ZatvoriPoruke(Sub() c.Close())
+        End Using
+        classCjenovnik.QueueSkladCijene_Stream(1)
+        Assert.Equal(3.5D, CDec(classCjenovnik.cacheSkladCijene.Rows.Find(New Object() {2, "A2"})("SKC_CIJENASA")))
+        Assert.Equal(2D, CDec(classCjenovnik.cacheSkladCijene.Rows.Find(New Object() {2, "A1"})("SKC_CIJENASA")))
+    End Sub
+
 End Class
