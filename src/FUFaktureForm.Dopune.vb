@@ -364,6 +364,16 @@ Partial Public Class FUFaktureForm
         End Using
     End Sub
 
+    ''' <summary>The automatic invoices' overview, as FaktureForm's same menu item opens it (online only).</summary>
+    Private Sub cm_autoFakture_Click(sender As Object, e As EventArgs) Handles cm_autoFakture.Click
+        If gOnlineOffLine <> 1 Then
+            OpcijaNijeDostupnaUOffLine()
+            Exit Sub
+        End If
+        Dim pregled As New AutoFakturePregledForm With {.MdiParent = Me.MdiParent}
+        pregled.Show()
+    End Sub
+
     Friend Sub UploadIztempCallback(ByVal zaID As String, ByVal NoviDoc As String)
         Dim red As Integer = GVZag.LocateByValue(0, colID, CInt(zaID))
         If red >= 0 Then OznaciDokument(red, NoviDoc)

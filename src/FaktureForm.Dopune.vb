@@ -255,6 +255,13 @@ Partial Public Class FaktureForm
         comboInfoArtikla.SelectedIndex = 1
     End Sub
 
+    ''' <summary>The header's currencies, as the sibling screens (FaktureSchedule) fill their lookup; the call alone reached the shared list and dropped it.</summary>
+    Private Sub PopulateLookUpValuta()
+        LookUpValuta.Properties.DataSource = classKursnaLista.PopulateLookUpValuta
+        LookUpValuta.Properties.ValueMember = "VALUTA"
+        LookUpValuta.Properties.DisplayMember = "DISPLAY"
+    End Sub
+
     ''' <summary>
     ''' Reads the focused invoice (the first data row under a focused group row) into clZag and
     ''' its header editors, the inverse of SnimiZaglavlje, as RMNarudzbeKupacaForm does.

@@ -501,8 +501,12 @@ Namespace CloudSifrarnici
         ''' </summary>
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
         Public Function BeginImport_KursnaLista(ByVal Firma As String, ByRef sMessage As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements LineWin.CloudSifrarnici.ICloudSifrarnici.BeginImport_KursnaLista
-            Return MyBase.Channel.BeginImport_KursnaLista(Firma, sMessage, callback, asyncState)
+            ' The call runs as the synchronous operation on a worker thread: Mono's channel takes the first argument
+            ' of an End method as its IAsyncResult, and this End lists sMessage first.
+            Return New Import_KursnaListaDelegat(AddressOf Me.Import_KursnaLista).BeginInvoke(Firma, sMessage, callback, asyncState)
         End Function
+
+        Private Delegate Function Import_KursnaListaDelegat(ByVal Firma As String, ByRef sMessage As String) As Boolean
         
         ''' <summary>
         ''' Here sMessage comes before the IAsyncResult, unlike every other End method in this
@@ -510,7 +514,7 @@ Namespace CloudSifrarnici
         ''' </summary>
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
         Public Function EndImport_KursnaLista(ByRef sMessage As String, ByVal result As System.IAsyncResult) As Boolean Implements LineWin.CloudSifrarnici.ICloudSifrarnici.EndImport_KursnaLista
-            Return MyBase.Channel.EndImport_KursnaLista(sMessage, result)
+            Return CType(CType(result, System.Runtime.Remoting.Messaging.AsyncResult).AsyncDelegate, Import_KursnaListaDelegat).EndInvoke(sMessage, result)
         End Function
         
         Private Function OnBeginImport_KursnaLista(ByVal inValues() As Object, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult

@@ -145,6 +145,9 @@ Partial Public Class Store
         ' The goods inquiries, worked out from the goods documents that Roba.vb keeps (Kartice.vb).
         Dim upit = RobniUpiti(op, firma, ulaz)
         If upit IsNot Nothing Then Return upit
+        ' The goods documents' deletes, a document made from an order and the rate import (Dokumenti.vb).
+        Dim brisanje = Dokument(op, firma, ulaz)
+        If brisanje IsNot Nothing Then Return brisanje
         ' The goods documents' headers and lines (Roba.vb).
         Dim roba = Robno(op, firma, ulaz)
         If roba IsNot Nothing Then Return roba

@@ -1,0 +1,82 @@
+' Stand-in cloud server: the deletes of the goods documents that Roba.vb keeps (a header goes with its lines, a
+' transfer with its receiving side), a new document made from an order (FaktServis_SnimanjeNoveFakture) and the
+' exchange-rate list's import. The ids come as the program sends them: one id or a comma-separated list (xNiz,
+' ZagIDs, nizID, ZagID, Niz, stavkaID).
+Partial Public Class Store
+
+    Private Shared ReadOnly RobnaBrisanja As String() = {"DeleteZag", "DeleteZagFakt", "DeleteZagFaktVise", "DeleteZagPredRn", "DeleteZagPri", "DeleteSta", "DeleteStaPri"}
+
+    ''' <summary>The answer of a goods document's delete or of the rate import, or Nothing for any other operation.</summary>
+    Private Function Dokument(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        ' The central bank's list is out of the stand-in's reach: the import adds no rate, and the rates kept (Snimi_KursnaLista)
+        ' are what the program's refresh after the import reads.
+        If op.Name = "Import_KursnaLista" Then Return New Dictionary(Of String, Object) From {{"", True}, {"sMessage", ""}}
+        If op.Name = "FaktServis_SnimanjeNoveFakture" AndAlso op.Contract = "ICloudRM" Then Return NoviDokument(firma, ulaz)
+        If op.Contract <> "ICloudRM" OrElse Not RobnaBrisanja.Contains(op.Name) Then Return Nothing
+        Dim niz = ulaz.Where(Function(p) {"xNiz", "ZagIDs", "nizID", "ZagID", "zagID", "Niz", "stavkaID"}.Contains(p.Key)).Select(Function(p) Convert.ToString(p.Value)).FirstOrDefault()
+        Dim ids = If(niz, "").Split(","c).Select(Function(x) x.Trim()).Where(Function(x) x <> "").ToList()
+        SyncLock _lock
+            Dim ds = Kept(firma, "Robno", True)
+            Dim zaglavlja = RobnaTabela(ds, "tblRMZag"), stavke = RobnaTabela(ds, "tblRMSta")
+            Dim jeStavka = op.Name.StartsWith("DeleteSta")
+            Dim t = If(jeStavka, stavke, zaglavlja)
+            ' A transfer's receiving side names the deleted one (RMZ_OTAC_ID, RMS_OTACID).
+            Dim otac = If(jeStavka, "RMS_OTACID", "RMZ_OTAC_ID")
+            Dim brisani = t.Rows.Cast(Of DataRow)().Where(Function(r) ids.Contains(Convert.ToString(r(0))) OrElse
+                                                              (op.Name.EndsWith("Pri") AndAlso t.Columns.Contains(otac) AndAlso ids.Contains(Convert.ToString(r(otac))))).ToList()
+            Dim zagIds = brisani.Select(Function(r) Convert.ToString(r(0))).ToList()
+            For Each r In brisani
+                t.Rows.Remove(r)
+            Next
+            If Not jeStavka Then
+                For Each r In stavke.Rows.Cast(Of DataRow)().Where(Function(x) zagIds.Contains(Convert.ToString(x("RMZ_ID")))).ToList()
+                    stavke.Rows.Remove(r)
+                Next
+            End If
+        End SyncLock
+        If op.ReturnType Is GetType(String) Then Return New Dictionary(Of String, Object) From {{"", ""}}
+        If op.ReturnType Is Nothing Then Return New Dictionary(Of String, Object)
+        Return Odgovor(op, New Dictionary(Of String, Object))
+    End Function
+
+    ''' <summary>
+    ''' A new document from the header and lines sent (tables tblRMZag, tblRMSta): its kind (RMZ_VD) as sent, the next
+    ''' number of that kind in the warehouse and year (six digits, as DajMiNoviBrojFakture), new ids; lines made from an
+    ''' order (izNarudzbeJe) go out of the warehouse: the order's quantity and amounts (RMS_ULAZ...) become the
+    ''' document's (RMS_IZLAZ...). Answers the new header's id.
+    ''' </summary>
+    Private Function NoviDokument(firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        Dim xDS = CType(ulaz("xDS"), DataSet)
+        Dim novi As Integer
+        SyncLock _lock
+            Dim ds = Kept(firma, "Robno", True)
+            Dim zaglavlja = RobnaTabela(ds, "tblRMZag"), stavke = RobnaTabela(ds, "tblRMSta")
+            Dim z = xDS.Tables("tblRMZag").Rows(0)
+            Dim red = zaglavlja.NewRow()
+            For Each c As DataColumn In z.Table.Columns
+                If zaglavlja.Columns.Contains(c.ColumnName) Then red(c.ColumnName) = z(c)
+            Next
+            novi = NajveciId(ds) + 1
+            red(0) = novi
+            Dim isti = zaglavlja.Rows.Cast(Of DataRow)().Where(Function(r) Convert.ToString(r("RMZ_SKLADISTE")) = Convert.ToString(red("RMZ_SKLADISTE")) AndAlso Convert.ToString(r("RMZ_VD")) = Convert.ToString(red("RMZ_VD")) AndAlso
+                                                                    Not IsDBNull(r("RMZ_DATDOK")) AndAlso Not IsDBNull(red("RMZ_DATDOK")) AndAlso CDate(r("RMZ_DATDOK")).Year = CDate(red("RMZ_DATDOK")).Year)
+            red("RMZ_DOK") = (isti.Select(Function(r) CInt(Val(Convert.ToString(r("RMZ_DOK"))))).DefaultIfEmpty(0).Max() + 1).ToString("000000")
+            zaglavlja.Rows.Add(red)
+            For Each s As DataRow In xDS.Tables("tblRMSta").Rows
+                Dim n = stavke.NewRow()
+                For Each c As DataColumn In s.Table.Columns
+                    If stavke.Columns.Contains(c.ColumnName) Then n(c.ColumnName) = s(c)
+                Next
+                n(0) = NajveciId(ds) + 1 : n("RMZ_ID") = novi
+                If True.Equals(ulaz("izNarudzbeJe")) Then
+                    For Each k In {"", "VPV", "MPV"}
+                        n("RMS_IZLAZ" & k) = n("RMS_ULAZ" & k) : n("RMS_ULAZ" & k) = 0D
+                    Next
+                End If
+                stavke.Rows.Add(n)
+            Next
+        End SyncLock
+        Return New Dictionary(Of String, Object) From {{"", novi}, {"sMsg", ""}}
+    End Function
+
+End Class

@@ -1,0 +1,279 @@
+Imports System.ComponentModel
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports LineWin
+
+' Goods documents and orders beyond their save (issue 19): the exchange rates the invoices' currency rests on, the
+' deletes of orders and their lines, the documents made from an order. Each job is run from MainForm's ribbon click
+' against the stand-in cloud server (stubs/CloudServer, in-process on 127.0.0.1), and the program's own reload reads
+' the result back.
+Public Class JobsDokumenti2Tests
+    Implements IDisposable
+
+    Private ReadOnly server As CloudServer.Server
+
+    Public Sub New()
+        Prijavi()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, Podaci(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        server.Stop()
+    End Sub
+
+    ' What the orders start from and the program has no save of (SkladForm only lists the warehouses): a
+    ' wholesale (1), a retail (2) and a production (3) warehouse with the signed-in user's right on each, the
+    ' company's record (its currency), the tariff and a unit; written as the server's seed (rows only).
+    Private Shared Function Podaci() As String
+        Dim folder = Path.Combine(Path.GetTempPath(), "JobsDokumenti2_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Dim pisi = Sub(porodica As String, tabela As String, kolone As String(), redovi As Object()())
+                       Dim ds As New DataSet(porodica)
+                       Dim t = ds.Tables.Add(tabela)
+                       For Each k In kolone
+                           t.Columns.Add(k)
+                       Next
+                       For Each r In redovi
+                           t.Rows.Add(r)
+                       Next
+                       ds.WriteXml(Path.Combine(folder, porodica & ".xml"), XmlWriteMode.IgnoreSchema)
+                   End Sub
+        pisi("Sklad", "tblSklad", {"SKL_ID", "SKL_NAZIV", "SKL_VRSTA_SKLADISTA", "SKL_AKTIVNO"},
+             {New Object() {1, "Veleprodaja centar", 1, 1}, New Object() {2, "Prodavnica 1", 2, 1}, New Object() {3, "Pogon proizvodnje", 3, 1}})
+        pisi("SkladUserRights", "tblSkladUserRights", {"SUR_ID", "SUR_USERID", "SUR_SKLADISTE", "SUR_VRSTAPRAVA"},
+             {New Object() {1, GetUser.UserID, 1, 4}, New Object() {2, GetUser.UserID, 2, 4}, New Object() {3, GetUser.UserID, 3, 4}})
+        pisi("ObrJed", "tblObrJed", {"OJ_ID", "OJ_NAZIV", "OJ_Aktivno"}, {New Object() {"1", "Centrala", 1}})
+        ' The articles' prices in the warehouses, which the calculations leave there.
+        pisi("SkladCijene_Stream", "tblSkladCijene", {"SKC_SKLADISTE", "SKC_SIFRA", "SKC_NC", "SKC_CIJENABEZ", "SKC_CIJENASA", "SKC_AKTIVNO", "SKC_WEB_IDE"},
+             {New Object() {1, "A1", "8", "10", "11.70", "true", "true"}, New Object() {1, "A2", "4", "5", "5.85", "true", "true"}, New Object() {2, "A1", "8", "10", "11.70", "true", "true"}, New Object() {3, "A1", "8", "10", "11.70", "true", "true"}})
+        pisi("Tarife", "tblTarife", {"TAR_BROJ", "TAR_NAZIV", "TAR_POSTO", "TAR_Aktivno"}, {New Object() {"E", "PDV 17%", 17, 1}})
+        ' Two ways of payment (the order's header names one).
+        pisi("NaciniPlacanja", "tblNaciniPlacanja", {"NP_ID", "NP_NAZIV", "NP_AKTIVNO"}, {New Object() {1, "Gotovina", 1}, New Object() {2, "Virman", 1}})
+        ' Two exchange rates the server keeps.
+        pisi("KursnaLista", "tblKursnaLista", {"KL_ID", "KL_VALUTA", "KL_DATUMOD", "KL_KURS"},
+             {New Object() {1, "EUR", "2026-01-01T00:00:00", "1.95583"}, New Object() {2, "USD", "2026-01-01T00:00:00", "1.8"}})
+        pisi("MojaFirma", "tblMojaFirma", {"FirmaIme", "DomVal", "RTF", "FakturaText", "PredracunText"}, {New Object() {"Demo d.o.o.", "BAM", "", "0", "0"}})
+        Return folder
+    End Function
+
+    ' The buyer, the buyers' account and the two articles, saved through the program's own code-list saves.
+    Private Shared Sub Sifre()
+        OsvjeziMojaFirma(gFirmaGUID)
+        classSklad.QueueSklad(1)
+        classSklad.QueueSkladUserRights(1)
+        classCjenovnik.QueueSkladCijene_Stream(1)
+        classObrJed.QueueObrJed(1)
+        classNaciniPlacanja.QueueNaciniPlacanja(1)
+        classDrzaveKantoniOpcine.QueueDrzave(1)
+        classDrzaveKantoniOpcine.QueueKantoni(1)
+        classDrzaveKantoniOpcine.QueueGradovi(1)
+        classKonta.QueueKonta(1)
+        Dim k = classKonta.cacheKonta.NewRow()
+        k("K_KONTO") = "2110" : k("K_OPISKONTA") = "Kupci u zemlji" : k("K_TIPKONTA") = "152"
+        classKonta.Snimi(True, k)
+        classPartneri.QueuePartneri(1)
+        Dim p = classPartneri.cachePartneri.NewRow
+        p("P_SIFRA") = "K1" : p("P_NAZIV") = "Kupac d.o.o." : p("P_TIP") = 254 : p("P_Aktivno") = 1
+        Dim cp As New classPartneri()
+        cp.SnimiAsync(True, p)
+        classArtikal.QueueArtikli(1)
+        For Each a In {({"A1", "Mlijeko", "l"}), ({"A2", "Hljeb", "kom"})}
+            Dim r = classArtikal.cacheArtikli.NewRow()
+            r("ART_SIFRA") = a(0) : r("ART_NAZIV") = a(1) : r("ART_JM") = a(2) : r("ART_GRUPA") = 1 : r("ART_TARIFA") = "E" : r("ART_VRSTA") = 0 : r("ART_AKTIVNO") = True
+            Using c As New classArtikal
+                c.Snimi(r)
+            End Using
+        Next
+        Assert.True(SacekajDok(Function()
+                                   classPartneri.QueuePartneri(1)
+                                   Return classPartneri.cachePartneri.Rows.Find("K1") IsNot Nothing
+                               End Function))
+        classKonta.QueueKonta(1)
+        classTarife.QueueTarife(1)
+        classArtikal.QueueArtikli(1)
+    End Sub
+
+    ' The screen's Load as Windows Forms raises it when the (here hidden) main window shows its MDI child.
+    Private Shared Sub Ucitana(ByVal forma As Form)
+        GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(forma, New Object() {EventArgs.Empty})
+        Sacekaj(5)
+    End Sub
+
+    ' A field as a person fills it: the text, then leaving the field (Validating, Validated).
+    Private Shared Function Unesi(ByVal polje As Control, ByVal tekst As String) As Boolean
+        polje.Text = tekst
+        Dim e As New CancelEventArgs()
+        GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(polje, New Object() {e})
+        If Not e.Cancel Then GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(polje, New Object() {EventArgs.Empty})
+        Return Not e.Cancel
+    End Function
+
+    ''' <summary>Runs the call, answers each message box it opens (yes to a question, else closes it) and gives their texts.</summary>
+    Private Shared Function Tekstovi(ByVal poziv As Action) As List(Of String)
+        Dim lista As New List(Of String)
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim m = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal)
+                                   If m Is Nothing Then Exit Sub
+                                   lista.Add(String.Join(" | ", m.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) CStr(x.GetValue(m)))))
+                                   Dim da = Dugmad(m).FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes OrElse b.Text.Replace("&", "") = "Yes")
+                                   If da Is Nothing Then m.Close() Else da.PerformClick()
+                               End Sub
+            t.Start()
+            poziv()
+            t.Stop()
+        End Using
+        Return lista
+    End Function
+
+    Private Shared Iterator Function Dugmad(ByVal c As Control) As IEnumerable(Of Button)
+        For Each d As Control In c.Controls
+            If TypeOf d Is Button Then Yield CType(d, Button)
+            For Each b In Dugmad(d)
+                Yield b
+            Next
+        Next
+    End Function
+
+    Private Shared Function Kupaca(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As RMNarudzbeKupacaForm
+        Dim nar = Otvori(Of RMNarudzbeKupacaForm)(f, strana, komanda)
+        Dim h = nar.Handle
+        Ucitana(nar)
+        Assert.True(SacekajDok(Function() nar.GCZag.DataSource IsNot Nothing AndAlso nar.cboNacinPlacanja.Properties.Items.Count > 0))
+        Return nar
+    End Function
+
+    Private Shared Sub Tipka(ByVal view As DevExpress.XtraGrid.Views.Base.BaseView, ByVal tipka As Keys)
+        GetType(DevExpress.XtraGrid.Views.Base.BaseView).GetMethod("OnHostKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.FlattenHierarchy) _
+            .Invoke(view, New Object() {New KeyEventArgs(tipka)})
+    End Sub
+
+    ' The rates' import (SIFKursneListe -> KursnaListaForm, Import): the local cache has lost its rates; the import's
+    ' answer ends without a fault and its refresh reads back the rates the server keeps. The invoice's header offers the
+    ' currencies and starts on the firm's own.
+    <Fact>
+    Public Sub RatesImportReadsBackTheKeptRatesAndTheInvoiceOffersTheCurrencies()
+        Sifre()
+        classKursnaLista.QueueKursnaLista(1)
+        Assert.Equal(2, classKursnaLista.cacheKursnaLista.Rows.Count)
+        classKursnaLista.cacheKursnaLista.Rows.Clear()
+        classKursnaLista.cacheKursnaLista.AcceptChanges()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim k = Otvori(Of KursnaListaForm)(f, f.rpSIF, f.SIFKursneListe)
+            Ucitana(k)
+            Assert.Equal(0, ZatvoriPoruke(Sub()
+                                              Klik(k.btnImport)
+                                              Assert.True(SacekajDok(Function() classKursnaLista.cacheKursnaLista.Rows.Count = 2))
+                                          End Sub))
+            Assert.Equal(1.95583D, classKursnaLista.GetKursNaDatumLINQ("EUR", Today))
+            Assert.Equal(1.8D, classKursnaLista.GetKursNaDatumLINQ("USD", Today))
+            k.Close()
+            Dim fak = Otvori(Of FaktureForm)(f, f.rpVP, f.btnVPFakture)
+            h = fak.Handle
+            Ucitana(fak)
+            Assert.True(SacekajDok(Function() fak.GCZag.DataSource IsNot Nothing))
+            Dim valute = CType(fak.LookUpValuta.Properties.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("VALUTA"))).ToList()
+            Assert.Contains("EUR", valute)
+            Assert.Contains("BAM", valute)
+            Klik(fak.btnNovoZaglavlje)
+            Assert.Equal("BAM", fak.LookUpValuta.EditValue)
+            ZatvoriPoruke(Sub() fak.Close())
+        End Using
+    End Sub
+
+    ' A customer order of K1 on the VP page with two lines (A1 x 2, A2 x 3), saved through the order screen; gives its id.
+    Private Shared Function Narudzba() As Integer
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim nar = Kupaca(f, f.rpVP, f.btnVPNarudzbeKupaca)
+            Klik(nar.btnNovoZaglavlje)
+            Unesi(nar.txtKupac, "K1")
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(nar.btnSnimiZag)))
+            Assert.True(SacekajDok(Function() nar.GVZag.RowCount = 1 AndAlso CInt(nar.GVZag.GetFocusedRowCellValue(nar.colRMZ_ID)) > 0))
+            Dim id = CInt(nar.GVZag.GetFocusedRowCellValue(nar.colRMZ_ID))
+            For Each s In {({"A1", 2D}), ({"A2", 3D})}
+                Klik(nar.btnNovaStavka)
+                Assert.True(Unesi(nar.txtSifra, CStr(s(0))))
+                nar.ceKolicina.EditValue = s(1)
+                Unesi(nar.ceKolicina, CStr(s(1)))
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(nar.btnSnimiSta)))
+            Next
+            Assert.True(SacekajDok(Function() nar.GVSta.RowCount = 2 AndAlso Enumerable.Range(0, 2).All(Function(i) CInt(nar.GVSta.GetRowCellValue(i, nar.colRMS_ID)) > 0)))
+            ZatvoriPoruke(Sub() nar.Close())
+            Return id
+        End Using
+    End Function
+
+    ' Deletes of a customer order (VP page): Delete on the lines' grid deletes the focused line after the question, on
+    ' the headers' grid the order; a new screen reads back one line, then no order.
+    <Fact>
+    Public Sub CustomerOrderDeletesALineThenTheOrder()
+        Sifre()
+        Narudzba()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim nar = Kupaca(f, f.rpVP, f.btnVPNarudzbeKupaca)
+            Assert.True(SacekajDok(Function() nar.GVZag.RowCount = 1 AndAlso nar.GVSta.RowCount = 2))
+            Dim a2 = Enumerable.Range(0, 2).First(Function(i) CStr(nar.GVSta.GetRowCellValue(i, nar.colRMS_SIFRA)) = "A2")
+            nar.GVSta.ClearSelection()
+            nar.GVSta.FocusedRowHandle = a2
+            nar.GVSta.SelectRow(a2)
+            Assert.Single(Tekstovi(Sub() Tipka(nar.GVSta, Keys.Delete)))
+            Assert.Equal(1, nar.GVSta.RowCount)
+            ZatvoriPoruke(Sub() nar.Close())
+        End Using
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim nar = Kupaca(f, f.rpVP, f.btnVPNarudzbeKupaca)
+            Assert.True(SacekajDok(Function() nar.GVZag.RowCount = 1 AndAlso nar.GVSta.RowCount = 1))
+            Sacekaj(5)
+            Assert.Equal(1, nar.GVSta.RowCount)
+            Assert.Equal("A1", nar.GVSta.GetRowCellValue(0, nar.colRMS_SIFRA))
+            nar.GVZag.SelectRow(nar.GVZag.FocusedRowHandle)
+            Assert.Single(Tekstovi(Sub() Tipka(nar.GVZag, Keys.Delete)))
+            Assert.Equal(0, nar.GVZag.RowCount)
+            ZatvoriPoruke(Sub() nar.Close())
+        End Using
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim nar = Kupaca(f, f.rpVP, f.btnVPNarudzbeKupaca)
+            Sacekaj(10)
+            Assert.Equal(0, nar.GVZag.RowCount)
+            ZatvoriPoruke(Sub() nar.Close())
+        End Using
+    End Sub
+
+    ' An invoice and a pro-forma made from a customer order (the order screen's services: Faktura, Predračun): the VP
+    ' page's invoices and pro-formas each list one new document of K1, numbered 000001, whose lines go out with the
+    ' order's quantities.
+    <Fact>
+    Public Sub InvoiceAndProFormaAreMadeFromACustomerOrder()
+        Sifre()
+        Narudzba()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim nar = Kupaca(f, f.rpVP, f.btnVPNarudzbeKupaca)
+            Assert.True(SacekajDok(Function() nar.GVZag.RowCount = 1 AndAlso nar.GVSta.RowCount = 2))
+            For Each b In {nar.btnServisFaktura, nar.btnServisPredracun}
+                Assert.Equal(0, ZatvoriPoruke(Sub() GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b, New Object() {Nothing})))
+            Next
+            ZatvoriPoruke(Sub() nar.Close())
+            For Each stavka In {f.btnVPFakture, f.btnVPPredracuni}
+                Dim fak = Otvori(Of FaktureForm)(f, f.rpVP, stavka)
+                h = fak.Handle
+                Ucitana(fak)
+                Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso fak.GVSta.RowCount = 2))
+                Assert.Equal("K1", fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_PARTNER))
+                Assert.Equal("000001", fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_DOK))
+                Dim stavke = Enumerable.Range(0, 2).OrderBy(Function(i) CStr(fak.GVSta.GetRowCellValue(i, fak.colRMS_SIFRA))).ToList()
+                Assert.Equal({"A1", "A2"}, stavke.Select(Function(i) CStr(fak.GVSta.GetRowCellValue(i, fak.colRMS_SIFRA))).ToArray())
+                Assert.Equal({2D, 3D}, stavke.Select(Function(i) CDec(fak.GVSta.GetRowCellValue(i, fak.colRMS_IZLAZ))).ToArray())
+                ZatvoriPoruke(Sub() fak.Close())
+            Next
+        End Using
+    End Sub
+
+End Class
