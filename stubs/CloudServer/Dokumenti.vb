@@ -1,17 +1,47 @@
 ' Stand-in cloud server: the deletes of the goods documents that Roba.vb keeps (a header goes with its lines, a
-' transfer with its receiving side), a new document made from an order (FaktServis_SnimanjeNoveFakture) and the
-' exchange-rate list's import. The ids come as the program sends them: one id or a comma-separated list (xNiz,
-' ZagIDs, nizID, ZagID, Niz, stavkaID).
+' transfer with its receiving side), a new document made from an order (FaktServis_SnimanjeNoveFakture), a customer
+' order made by its wizard, an order's warehouse order (its print data) and the exchange-rate list's import. The ids
+' come as the program sends them: one id or a comma-separated list (xNiz, ZagIDs, nizID, ZagID, Niz, stavkaID).
 Partial Public Class Store
 
     Private Shared ReadOnly RobnaBrisanja As String() = {"DeleteZag", "DeleteZagFakt", "DeleteZagFaktVise", "DeleteZagPredRn", "DeleteZagPri", "DeleteSta", "DeleteStaPri"}
 
-    ''' <summary>The answer of a goods document's delete or of the rate import, or Nothing for any other operation.</summary>
+    ''' <summary>The answer of one of the operations above, or Nothing for any other operation.</summary>
     Private Function Dokument(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
         ' The central bank's list is out of the stand-in's reach: the import adds no rate, and the rates kept (Snimi_KursnaLista)
         ' are what the program's refresh after the import reads.
         If op.Name = "Import_KursnaLista" Then Return New Dictionary(Of String, Object) From {{"", True}, {"sMessage", ""}}
-        If op.Name = "FaktServis_SnimanjeNoveFakture" AndAlso op.Contract = "ICloudRM" Then Return NoviDokument(firma, ulaz)
+        ' A document from an order's header and lines (tables tblRMZag, tblRMSta): lines made from an order (izNarudzbeJe)
+        ' go out of the warehouse, the order's quantity and amounts (RMS_ULAZ...) become the document's (RMS_IZLAZ...).
+        If op.Name = "FaktServis_SnimanjeNoveFakture" AndAlso op.Contract = "ICloudRM" Then
+            Dim xDS = CType(ulaz("xDS"), DataSet)
+            Dim premjesti = If(True.Equals(ulaz("izNarudzbeJe")), {"", "VPV", "MPV"}.Select(Function(k) {"RMS_ULAZ" & k, "RMS_IZLAZ" & k}).ToArray(), New String()() {})
+            Return New Dictionary(Of String, Object) From {{"", NoviDokument(firma, xDS.Tables("tblRMZag").Rows(0), xDS.Tables("tblRMSta").Rows.Cast(Of DataRow)(), premjesti)}, {"sMsg", ""}}
+        End If
+        ' The customer orders' wizard (NarudzbeKupacaWizardKreiranje): an order from its header (table Zaglavlje) and the codes
+        ' and quantities entered (Stavke: RMS_SIFRA, RMS_IZLAZ); an order keeps its quantity in RMS_ULAZ, as its own screen saves it.
+        If op.Name = "NarudzbeKupacaWizardKreiranje" Then
+            Dim ds = CType(ulaz("xDS"), DataSet)
+            NoviDokument(firma, ds.Tables("Zaglavlje").Rows(0), ds.Tables("Stavke").Rows.Cast(Of DataRow)(), {({"RMS_IZLAZ", "RMS_ULAZ"})})
+            Return New Dictionary(Of String, Object) From {{"", ""}}
+        End If
+        ' A customer order's warehouse order (PrintNalogSkladistuIzNarudzbe): the order's print data (PrintNarudzba) and each
+        ' article's stock in the order's warehouse (STANJE: the kept lines in less out; orders and pro-formas move none).
+        If op.Name = "PrintNalogSkladistuIzNarudzbe" Then
+            Dim ispis = CType(Obradi(New Operacija With {.Name = "PrintNarudzba", .Contract = op.Contract}, New Dictionary(Of String, Object) From {{"FirmaID", firma}, {"FazID", ulaz("RMZID")}})(""), DataSet)
+            Dim t = ispis.Tables("Faktura")
+            t.Columns.Add("STANJE", GetType(Decimal))
+            SyncLock _lock
+                Dim ds = Kept(firma, "Robno", True)
+                Dim zaglavlja = RobnaTabela(ds, "tblRMZag").Rows.Cast(Of DataRow)().Where(Function(z) Not {1, 3}.Contains(CInt(If(IsDBNull(z("RMZ_VD")), 0, z("RMZ_VD"))) \ 10)).ToDictionary(Function(z) Convert.ToString(z("RMZ_ID")))
+                Dim broj = Function(r As DataRow, k As String) If(IsDBNull(r(k)), 0D, CDec(r(k)))
+                For Each red As DataRow In t.Rows
+                    red("STANJE") = RobnaTabela(ds, "tblRMSta").Rows.Cast(Of DataRow)().Where(Function(x) zaglavlja.ContainsKey(Convert.ToString(x("RMZ_ID"))) AndAlso Convert.ToString(x("RMS_SIFRA")) = Convert.ToString(red("ARTIKAL_SIFRA")) AndAlso
+                                                                                            Convert.ToString(zaglavlja(Convert.ToString(x("RMZ_ID")))("RMZ_SKLADISTE")) = Convert.ToString(red("KONTO"))).Sum(Function(x) broj(x, "RMS_ULAZ") - broj(x, "RMS_IZLAZ"))
+                Next
+            End SyncLock
+            Return New Dictionary(Of String, Object) From {{"", ispis}}
+        End If
         If op.Contract <> "ICloudRM" OrElse Not RobnaBrisanja.Contains(op.Name) Then Return Nothing
         Dim niz = ulaz.Where(Function(p) {"xNiz", "ZagIDs", "nizID", "ZagID", "zagID", "Niz", "stavkaID"}.Contains(p.Key)).Select(Function(p) Convert.ToString(p.Value)).FirstOrDefault()
         Dim ids = If(niz, "").Split(","c).Select(Function(x) x.Trim()).Where(Function(x) x <> "").ToList()
@@ -40,18 +70,15 @@ Partial Public Class Store
     End Function
 
     ''' <summary>
-    ''' A new document from the header and lines sent (tables tblRMZag, tblRMSta): its kind (RMZ_VD) as sent, the next
-    ''' number of that kind in the warehouse and year (six digits, as DajMiNoviBrojFakture), new ids; lines made from an
-    ''' order (izNarudzbeJe) go out of the warehouse: the order's quantity and amounts (RMS_ULAZ...) become the
-    ''' document's (RMS_IZLAZ...). Answers the new header's id.
+    ''' A new document from a header row and its line rows: its kind (RMZ_VD) as sent, the next number of that kind in the
+    ''' warehouse and year (six digits, as DajMiNoviBrojFakture), new ids; each pair of premjesti moves a line's value from
+    ''' its first column to its second. Gives the new header's id.
     ''' </summary>
-    Private Function NoviDokument(firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
-        Dim xDS = CType(ulaz("xDS"), DataSet)
+    Private Function NoviDokument(firma As String, z As DataRow, redovi As IEnumerable(Of DataRow), premjesti As String()()) As Integer
         Dim novi As Integer
         SyncLock _lock
             Dim ds = Kept(firma, "Robno", True)
             Dim zaglavlja = RobnaTabela(ds, "tblRMZag"), stavke = RobnaTabela(ds, "tblRMSta")
-            Dim z = xDS.Tables("tblRMZag").Rows(0)
             Dim red = zaglavlja.NewRow()
             For Each c As DataColumn In z.Table.Columns
                 If zaglavlja.Columns.Contains(c.ColumnName) Then red(c.ColumnName) = z(c)
@@ -62,21 +89,19 @@ Partial Public Class Store
                                                                     Not IsDBNull(r("RMZ_DATDOK")) AndAlso Not IsDBNull(red("RMZ_DATDOK")) AndAlso CDate(r("RMZ_DATDOK")).Year = CDate(red("RMZ_DATDOK")).Year)
             red("RMZ_DOK") = (isti.Select(Function(r) CInt(Val(Convert.ToString(r("RMZ_DOK"))))).DefaultIfEmpty(0).Max() + 1).ToString("000000")
             zaglavlja.Rows.Add(red)
-            For Each s As DataRow In xDS.Tables("tblRMSta").Rows
+            For Each s As DataRow In redovi
                 Dim n = stavke.NewRow()
                 For Each c As DataColumn In s.Table.Columns
                     If stavke.Columns.Contains(c.ColumnName) Then n(c.ColumnName) = s(c)
                 Next
                 n(0) = NajveciId(ds) + 1 : n("RMZ_ID") = novi
-                If True.Equals(ulaz("izNarudzbeJe")) Then
-                    For Each k In {"", "VPV", "MPV"}
-                        n("RMS_IZLAZ" & k) = n("RMS_ULAZ" & k) : n("RMS_ULAZ" & k) = 0D
-                    Next
-                End If
+                For Each k In premjesti
+                    n(k(1)) = n(k(0)) : n(k(0)) = 0D
+                Next
                 stavke.Rows.Add(n)
             Next
         End SyncLock
-        Return New Dictionary(Of String, Object) From {{"", novi}, {"sMsg", ""}}
+        Return novi
     End Function
 
 End Class

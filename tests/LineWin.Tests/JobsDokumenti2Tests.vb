@@ -145,6 +145,10 @@ Public Class JobsDokumenti2Tests
         Return nar
     End Function
 
+    Private Shared Sub KlikStavke(ByVal item As DevExpress.XtraBars.BarItem)
+        GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, New Object() {Nothing})
+    End Sub
+
     Private Shared Sub Tipka(ByVal view As DevExpress.XtraGrid.Views.Base.BaseView, ByVal tipka As Keys)
         GetType(DevExpress.XtraGrid.Views.Base.BaseView).GetMethod("OnHostKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.FlattenHierarchy) _
             .Invoke(view, New Object() {New KeyEventArgs(tipka)})
@@ -257,8 +261,8 @@ Public Class JobsDokumenti2Tests
             Dim h = f.Handle
             Dim nar = Kupaca(f, f.rpVP, f.btnVPNarudzbeKupaca)
             Assert.True(SacekajDok(Function() nar.GVZag.RowCount = 1 AndAlso nar.GVSta.RowCount = 2))
-            For Each b In {nar.btnServisFaktura, nar.btnServisPredracun}
-                Assert.Equal(0, ZatvoriPoruke(Sub() GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b, New Object() {Nothing})))
+            For Each b In {nar.btnServisFaktura, nar.btnServisPredracun, nar.btnServisPrijenosnica}
+                Assert.Equal(0, ZatvoriPoruke(Sub() KlikStavke(b)))
             Next
             ZatvoriPoruke(Sub() nar.Close())
             For Each stavka In {f.btnVPFakture, f.btnVPPredracuni}
@@ -273,6 +277,105 @@ Public Class JobsDokumenti2Tests
                 Assert.Equal({2D, 3D}, stavke.Select(Function(i) CDec(fak.GVSta.GetRowCellValue(i, fak.colRMS_IZLAZ))).ToArray())
                 ZatvoriPoruke(Sub() fak.Close())
             Next
+            Dim p = Otvori(Of PrijenosniceForm)(f, f.rpVP, f.btnVPPrijenosnice)
+            h = p.Handle
+            Ucitana(p)
+            Assert.True(SacekajDok(Function() p.GVZag.RowCount = 1 AndAlso p.GVSta.RowCount = 2))
+            Assert.Equal(3D, CDec(p.GVSta.GetRowCellValue(p.GVSta.LocateByValue(0, p.colRMS_SIFRA, "A2"), "RMS_IZLAZ")))
+            ZatvoriPoruke(Sub() p.Close())
+        End Using
+    End Sub
+
+    ' The invoices' service "delete all current invoices" (VP page): two invoices made from orders are listed; after the
+    ' question the list is empty, and a new screen reads no invoice back.
+    <Fact>
+    Public Sub DeletingAllCurrentInvoicesEmptiesTheList()
+        Sifre()
+        Narudzba()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim nar = Kupaca(f, f.rpVP, f.btnVPNarudzbeKupaca)
+            Assert.True(SacekajDok(Function() nar.GVZag.RowCount = 1 AndAlso nar.GVSta.RowCount = 2))
+            For i = 1 To 2
+                Assert.Equal(0, ZatvoriPoruke(Sub() KlikStavke(nar.btnServisFaktura)))
+            Next
+            ZatvoriPoruke(Sub() nar.Close())
+            Dim fak = Otvori(Of FaktureForm)(f, f.rpVP, f.btnVPFakture)
+            h = fak.Handle
+            Ucitana(fak)
+            Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 2))
+            Assert.Single(Tekstovi(Sub() KlikStavke(fak.btnBrisiSVETekuceFakture)))
+            Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 0))
+            ' The screen reads its (now empty) lists again before it is closed.
+            Sacekaj(10)
+            ZatvoriPoruke(Sub() fak.Close())
+            fak = Otvori(Of FaktureForm)(f, f.rpVP, f.btnVPFakture)
+            h = fak.Handle
+            Ucitana(fak)
+            Assert.True(SacekajDok(Function() fak.GCZag.DataSource IsNot Nothing))
+            Sacekaj(5)
+            Assert.Equal(0, fak.GVZag.RowCount)
+            ZatvoriPoruke(Sub() fak.Close())
+        End Using
+    End Sub
+
+    ' The customer order's warehouse order (print menu, "Nalog skladištu"): its report opens in a preview with the
+    ' order's two lines, their quantities and the articles' stock in the warehouse (an invoice made from the order took
+    ' A1 2 and A2 3 out).
+    <Fact>
+    Public Sub CustomerOrdersWarehouseOrderPrintsItsLinesWithTheStock()
+        Sifre()
+        Dim id = Narudzba()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim nar = Kupaca(f, f.rpVP, f.btnVPNarudzbeKupaca)
+            Assert.True(SacekajDok(Function() nar.GVZag.RowCount = 1 AndAlso nar.GVSta.RowCount = 2))
+            Assert.Equal(0, ZatvoriPoruke(Sub() KlikStavke(nar.btnServisFaktura)))
+            Dim prije = Application.OpenForms.Count
+            Assert.Equal(0, ZatvoriPoruke(Sub() KlikStavke(nar.btnNalogSkladistu)))
+            Assert.Equal(prije + 1, Application.OpenForms.Count)
+            Application.OpenForms.Cast(Of Form)().Last().Close()
+            ZatvoriPoruke(Sub() nar.Close())
+        End Using
+        ' The report's data, as the print made it.
+        Dim rpt As New RMNalogSkladistu("", id, "0", "0", "0", "0", "dbo.tblRMSta.RMS_ID ASC", False, True, 1)
+        Dim t = CType(rpt.DataSource, DataSet).Tables("Garancija")
+        Assert.Equal({"A1|2|-2", "A2|3|-3"}, t.Rows.Cast(Of DataRow)().Select(Function(r) r("ST1") & "|" & CDec(r("BR2")) & "|" & CDec(r("BR1"))).OrderBy(Function(x) x).ToArray())
+    End Sub
+
+    ' The customer orders' wizard (the order screen's "new header by wizard"): a buyer, the page's warehouse and two codes
+    ' with quantities make an order; the screen's list shows it with both lines.
+    <Fact>
+    Public Sub CustomerOrderWizardMakesAnOrderWithTwoLines()
+        Sifre()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim nar = Kupaca(f, f.rpVP, f.btnVPNarudzbeKupaca)
+            KlikStavke(nar.btnNovoZagWizard)
+            Dim w = f.MdiChildren.OfType(Of RMNarudzbeKupacaWizard)().Single()
+            h = w.Handle
+            Ucitana(w)
+            ' Without codes nothing is made.
+            w.txtKupac.Text = "K1"
+            w.lueSkladiste.EditValue = CShort(1)
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(w.btnKreiraj)))
+            w.dtStavke.Rows(0).ItemArray = {"A1", 4D}
+            w.dtStavke.Rows(1).ItemArray = {"A2", 5D}
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(w.btnKreiraj)))
+            ' The wizard closes and the screen's headers are read again.
+            Assert.DoesNotContain(w, f.MdiChildren)
+            SacekajDok(Function() nar.GVZag.RowCount = 1)
+            Assert.Equal(1, nar.GVZag.RowCount)
+            Sacekaj(5)
+            ZatvoriPoruke(Sub() nar.Close())
+        End Using
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim nar = Kupaca(f, f.rpVP, f.btnVPNarudzbeKupaca)
+            Assert.True(SacekajDok(Function() nar.GVZag.RowCount = 1 AndAlso nar.GVSta.RowCount = 2))
+            Assert.Equal("K1", nar.GVZag.GetFocusedRowCellValue(nar.colRMZ_PARTNER))
+            Assert.Equal(4D, CDec(nar.GVSta.GetRowCellValue(nar.GVSta.LocateByValue(0, nar.colRMS_SIFRA, "A1"), nar.colRMS_ULAZ)))
+            ZatvoriPoruke(Sub() nar.Close())
         End Using
     End Sub
 
