@@ -1,7 +1,8 @@
 ' Stand-in cloud server: the deletes of the goods documents that Roba.vb keeps (a header goes with its lines, a
 ' transfer with its receiving side), a new document made from an order (FaktServis_SnimanjeNoveFakture), a customer
-' order made by its wizard, an order's warehouse order (its print data) and the exchange-rate list's import. The ids
-' come as the program sends them: one id or a comma-separated list (xNiz, ZagIDs, nizID, ZagID, Niz, stavkaID).
+' order made by its wizard, the print data of an invoice's delivery note and of an order's warehouse order and the
+' exchange-rate list's import. The ids come as the program sends them: one id or a comma-separated list (xNiz,
+' ZagIDs, nizID, ZagID, Niz, stavkaID).
 Partial Public Class Store
 
     Private Shared ReadOnly RobnaBrisanja As String() = {"DeleteZag", "DeleteZagFakt", "DeleteZagFaktVise", "DeleteZagPredRn", "DeleteZagPri", "DeleteSta", "DeleteStaPri"}
@@ -22,6 +23,9 @@ Partial Public Class Store
         ' and quantities entered (Stavke: RMS_SIFRA, RMS_IZLAZ); an order keeps its quantity in RMS_ULAZ, as its own screen saves it.
         If op.Name = "NarudzbeKupacaWizardKreiranje" Then
             Dim ds = CType(ulaz("xDS"), DataSet)
+            ' A new order's status is the first (1), as the order screen's new header starts.
+            Dim zag = ds.Tables("Zaglavlje")
+            If Not zag.Columns.Contains("RMZ_POS_STATUS") Then zag.Columns.Add("RMZ_POS_STATUS", GetType(Short)) : zag.Rows(0)("RMZ_POS_STATUS") = 1S
             NoviDokument(firma, ds.Tables("Zaglavlje").Rows(0), ds.Tables("Stavke").Rows.Cast(Of DataRow)(), {({"RMS_IZLAZ", "RMS_ULAZ"})})
             Return New Dictionary(Of String, Object) From {{"", ""}}
         End If
@@ -38,6 +42,31 @@ Partial Public Class Store
                 For Each red As DataRow In t.Rows
                     red("STANJE") = RobnaTabela(ds, "tblRMSta").Rows.Cast(Of DataRow)().Where(Function(x) zaglavlja.ContainsKey(Convert.ToString(x("RMZ_ID"))) AndAlso Convert.ToString(x("RMS_SIFRA")) = Convert.ToString(red("ARTIKAL_SIFRA")) AndAlso
                                                                                             Convert.ToString(zaglavlja(Convert.ToString(x("RMZ_ID")))("RMZ_SKLADISTE")) = Convert.ToString(red("KONTO"))).Sum(Function(x) broj(x, "RMS_ULAZ") - broj(x, "RMS_IZLAZ"))
+                Next
+            End SyncLock
+            Return New Dictionary(Of String, Object) From {{"", ispis}}
+        End If
+        ' A goods invoice's print data (PrintFaktura, the delivery note's and warehouse order's): as a service invoice's (IspisFakture),
+        ' with what the delivery note reads besides: the line's purchase price and location, the header's way of delivery
+        ' and whether it is free, the article's country of origin.
+        If op.Name = "PrintFaktura" AndAlso op.Contract = "ICloudRM" Then
+            Dim ispis = IspisFakture(firma, CInt(ulaz("FazID")))
+            Dim t = ispis.Tables("Faktura")
+            For Each k In {"NC", "RMZ_ISPORUKA_NACIN", "RMZ_ISPORUKA_BESPLATNA"}
+                t.Columns.Add(k, GetType(Decimal))
+            Next
+            t.Columns.Add("LOKACIJA") : t.Columns.Add("ART_ZEMLJAPORIJEKLA")
+            SyncLock _lock
+                Dim ds = Kept(firma, "Robno", True)
+                Dim z = RobnaTabela(ds, "tblRMZag").Select("RMZ_ID = " & CInt(ulaz("FazID"))).FirstOrDefault()
+                Dim stavke = RobnaTabela(ds, "tblRMSta").Select("RMZ_ID = " & CInt(ulaz("FazID")))
+                Dim artikli = Redovi(Kept(firma, "Artikli", False))
+                Dim broj = Function(r As DataRow, k As String) If(r Is Nothing OrElse Not r.Table.Columns.Contains(k) OrElse IsDBNull(r(k)), 0D, Convert.ToDecimal(r(k)))
+                For i = 0 To t.Rows.Count - 1
+                    Dim a = artikli.FirstOrDefault(Function(x) Convert.ToString(x("ART_SIFRA")) = Convert.ToString(stavke(i)("RMS_SIFRA")))
+                    t.Rows(i)("NC") = broj(stavke(i), "RMS_NC") : t.Rows(i)("LOKACIJA") = ""
+                    t.Rows(i)("RMZ_ISPORUKA_NACIN") = broj(z, "RMZ_ISPORUKA_NACIN") : t.Rows(i)("RMZ_ISPORUKA_BESPLATNA") = broj(z, "RMZ_ISPORUKA_BESPLATNA")
+                    t.Rows(i)("ART_ZEMLJAPORIJEKLA") = If(a IsNot Nothing AndAlso a.Table.Columns.Contains("ART_ZEMLJAPORIJEKLA"), a("ART_ZEMLJAPORIJEKLA"), DBNull.Value)
                 Next
             End SyncLock
             Return New Dictionary(Of String, Object) From {{"", ispis}}

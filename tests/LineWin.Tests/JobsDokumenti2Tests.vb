@@ -343,6 +343,40 @@ Public Class JobsDokumenti2Tests
         Assert.Equal({"A1|2|-2", "A2|3|-3"}, t.Rows.Cast(Of DataRow)().Select(Function(r) r("ST1") & "|" & CDec(r("BR2")) & "|" & CDec(r("BR1"))).OrderBy(Function(x) x).ToArray())
     End Sub
 
+    ' An invoice's delivery note (the invoice's print window, kind "otpremnica"): for an invoice made from an order, its
+    ' report opens in a preview with the invoice's two lines and their quantities.
+    <Fact>
+    Public Sub InvoicesDeliveryNotePrintsItsLines()
+        Sifre()
+        Narudzba()
+        Dim id As Integer
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim nar = Kupaca(f, f.rpVP, f.btnVPNarudzbeKupaca)
+            Assert.True(SacekajDok(Function() nar.GVZag.RowCount = 1 AndAlso nar.GVSta.RowCount = 2))
+            Assert.Equal(0, ZatvoriPoruke(Sub() KlikStavke(nar.btnServisFaktura)))
+            ZatvoriPoruke(Sub() nar.Close())
+            Dim fak = Otvori(Of FaktureForm)(f, f.rpVP, f.btnVPFakture)
+            h = fak.Handle
+            Ucitana(fak)
+            Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso fak.GVSta.RowCount = 2))
+            id = CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID))
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(fak.btnPrint)))
+            Dim p = Application.OpenForms.OfType(Of FakturePrintForm)().Single()
+            p.rgVrstaDokumenta.EditValue = CShort(5)
+            Dim prije = Application.OpenForms.Count
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(p.btnPrint)))
+            Assert.Equal(prije + 1, Application.OpenForms.Count)
+            Application.OpenForms.Cast(Of Form)().Last().Close()
+            p.Close()
+            ZatvoriPoruke(Sub() fak.Close())
+        End Using
+        ' The report's data, as the print made it.
+        Dim rpt As New RMOtpremnica("", id)
+        Dim t = CType(rpt.DataSource, DataSet).Tables("Garancija")
+        Assert.Equal({"A1|2", "A2|3"}, t.Rows.Cast(Of DataRow)().Select(Function(r) r("ST1") & "|" & CDec(r("BR1"))).OrderBy(Function(x) x).ToArray())
+    End Sub
+
     ' The customer orders' wizard (the order screen's "new header by wizard"): a buyer, the page's warehouse and two codes
     ' with quantities make an order; the screen's list shows it with both lines.
     <Fact>
