@@ -47,7 +47,7 @@ Public Class JobsDokumenti2Tests
         pisi("ObrJed", "tblObrJed", {"OJ_ID", "OJ_NAZIV", "OJ_Aktivno"}, {New Object() {"1", "Centrala", 1}})
         ' The articles' prices in the warehouses, which the calculations leave there.
         pisi("SkladCijene_Stream", "tblSkladCijene", {"SKC_SKLADISTE", "SKC_SIFRA", "SKC_NC", "SKC_CIJENABEZ", "SKC_CIJENASA", "SKC_AKTIVNO", "SKC_WEB_IDE"},
-             {New Object() {1, "A1", "8", "10", "11.70", "true", "true"}, New Object() {1, "A2", "4", "5", "5.85", "true", "true"}, New Object() {2, "A1", "8", "10", "11.70", "true", "true"}, New Object() {3, "A1", "8", "10", "11.70", "true", "true"}})
+             {New Object() {1, "A1", "8", "10", "11.70", "true", "true"}, New Object() {1, "A2", "4", "5", "5.85", "true", "true"}, New Object() {2, "A1", "8", "10", "11.70", "true", "true"}, New Object() {3, "A1", "8", "10", "11.70", "true", "true"}, New Object() {3, "A2", "4", "5", "5.85", "true", "true"}})
         pisi("Tarife", "tblTarife", {"TAR_BROJ", "TAR_NAZIV", "TAR_POSTO", "TAR_Aktivno"}, {New Object() {"E", "PDV 17%", 17, 1}})
         ' Two ways of payment (the order's header names one).
         pisi("NaciniPlacanja", "tblNaciniPlacanja", {"NP_ID", "NP_NAZIV", "NP_AKTIVNO"}, {New Object() {1, "Gotovina", 1}, New Object() {2, "Virman", 1}})
@@ -410,6 +410,78 @@ Public Class JobsDokumenti2Tests
             Assert.Equal("K1", nar.GVZag.GetFocusedRowCellValue(nar.colRMZ_PARTNER))
             Assert.Equal(4D, CDec(nar.GVSta.GetRowCellValue(nar.GVSta.LocateByValue(0, nar.colRMS_SIFRA, "A1"), nar.colRMS_ULAZ)))
             ZatvoriPoruke(Sub() nar.Close())
+        End Using
+    End Sub
+
+    ' A work order's material lines (PRO page): an order for A1 10 and A2 5 made as its screen makes it (the product
+    ' dialog driven as JobsProizvodnjaTests drives it); a material line without its code is refused; A2 8 for the first
+    ' product and A1 2 for the second save and get ids; a new screen lists both lines of the order.
+    <Fact>
+    Public Sub WorkOrderSavesTwoMaterialLinesForItsProducts()
+        Sifre()
+        Dim staro = {GL_PRO, GL_ROBNO}
+        GL_PRO = 1 : GL_ROBNO = 1
+        Dim pro = Function(ime As String) GetType(JobsProizvodnjaTests).GetMethod(ime, BindingFlags.NonPublic Or BindingFlags.Static)
+        Try
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim r = Otvori(Of RadniNalogForm)(f, f.rpPRO, f.btnPRORadniNalozi)
+                Ucitana(r)
+                Assert.True(CBool(pro("Ucitan").Invoke(Nothing, {r})))
+                ZatvoriPoruke(Sub() Klik(r.btnNovoZaglavlje))
+                r.LookUpSkladistaNa.EditValue = 3S
+                For Each p In {({"A1", 10D}), ({"A2", 5D})}
+                    Assert.Equal(1, CInt(pro("Proizvodi").Invoke(Nothing, {CType(Sub() Klik(r.btnNoviArtikal), Action), p(0), p(1)})))
+                Next
+                r.txtBroj.Text = "1"
+                Assert.True(CBool(pro("Ucitan").Invoke(Nothing, {r})))
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(r.btnSnimiZag)))
+                Assert.True(SacekajDok(Function() r.GVZag.RowCount = 1 AndAlso CInt(r.GVZag.GetFocusedRowCellValue(r.colRMZ_ID)) > 0))
+                Assert.True(SacekajDok(Function() r.LookUpZaSifru.Properties.DataSource IsNot Nothing AndAlso CType(r.LookUpZaSifru.Properties.DataSource, DataTable).Rows.Count = 2))
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(r.btnNovaStavka)))
+                r.LookUpZaSifru.ItemIndex = 0
+                r.ceKolicina.EditValue = 8D
+                Assert.Equal(1, ZatvoriPoruke(Sub() Klik(r.btnSnimiSta)))
+                For Each m In {({"A2", 8D, 0}), ({"A1", 2D, 1})}
+                    r.LookUpZaSifru.ItemIndex = CInt(m(2))
+                    Assert.True(Unesi(r.txtSifra, CStr(m(0))))
+                    r.ceKolicina.EditValue = m(1)
+                    Assert.Equal(0, ZatvoriPoruke(Sub() Klik(r.btnSnimiSta)))
+                Next
+                Assert.True(SacekajDok(Function() r.GVSta.RowCount = 2 AndAlso Enumerable.Range(0, 2).All(Function(i) CInt(r.GVSta.GetRowCellValue(i, r.colRMS_ID)) > 0)))
+                ZatvoriPoruke(Sub() Klik(r.btnOtkaziSta))
+                Sacekaj(5)
+                ZatvoriPoruke(Sub() r.Close())
+            End Using
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim r = Otvori(Of RadniNalogForm)(f, f.rpPRO, f.btnPRORadniNalozi)
+                Ucitana(r)
+                Assert.True(SacekajDok(Function() r.GVZag.RowCount = 1 AndAlso r.GVSta.RowCount = 2))
+                Assert.Equal(8D, CDec(r.GVSta.GetRowCellValue(r.GVSta.LocateByValue(0, r.colRMS_SIFRA, "A2"), "RMS_IZLAZ")))
+                Assert.Equal(2D, CDec(r.GVSta.GetRowCellValue(r.GVSta.LocateByValue(0, r.colRMS_SIFRA, "A1"), "RMS_IZLAZ")))
+                Sacekaj(5)
+                ZatvoriPoruke(Sub() r.Close())
+            End Using
+        Finally
+            GL_PRO = staro(0) : GL_ROBNO = staro(1)
+        End Try
+    End Sub
+
+    ' Events (issue 16): the service invoices' list menu item for the automatic invoices opens their overview as a
+    ' screen of the main window, as FaktureForm's same item does.
+    <Fact>
+    Public Sub EventsServiceInvoicesAutomaticInvoicesMenuOpensTheirOverview()
+        Sifre()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim s = Otvori(Of FUFaktureForm)(f, f.rpFU, f.btnFaktureUsluga)
+            h = s.Handle
+            Ucitana(s)
+            s.cm_autoFakture.PerformClick()
+            Dim a = f.MdiChildren.OfType(Of AutoFakturePregledForm)().Single()
+            a.Close()
+            ZatvoriPoruke(Sub() s.Close())
         End Using
     End Sub
 
