@@ -263,8 +263,8 @@ Partial Public Class FaktureForm
     End Sub
 
     ''' <summary>
-    ''' Reads the focused invoice (the first data row under a focused group row) into clZag and
-    ''' its header editors, the inverse of SnimiZaglavlje, as RMNarudzbeKupacaForm does.
+    ''' Reads the focused invoice (the first data row under a focused group row) into clZag,
+    ''' its header editors and its payment methods, the inverse of SnimiZaglavlje, as RMNarudzbeKupacaForm does.
     ''' </summary>
     Private Sub LoadZaglavlje()
         If GVZag.IsGroupRow(GVZag.FocusedRowHandle) Then
@@ -323,6 +323,8 @@ Partial Public Class FaktureForm
         ' contract is selected in it.
         PopulateLookupTenderi(clZag.P04_RMZ_DATDOK, clZag.P13_RMZ_PARTNER)
         GLETenderi.EditValue = clZag.P36_RMZ_REAL_UGOVORID
+        ' Its payment methods, which the copy, storno and credit note send on right after this read.
+        PopulateGridNacinaPlacanja(zagid)
     End Sub
 
     ''' <summary>
@@ -563,7 +565,6 @@ Partial Public Class FaktureForm
         SetHourGlass(True)
         ClearZaglavlje()
         LoadZaglavlje()
-        PopulateGridNacinaPlacanja(zagid)
         isNew = False
         LockBasicWindow(1)
         txtBroj.Focus()

@@ -1,8 +1,8 @@
 ' Stand-in cloud server: the deletes of the goods documents that Roba.vb keeps (a header goes with its lines, a
-' transfer with its receiving side), a new document made from an order (FaktServis_SnimanjeNoveFakture), a customer
-' order made by its wizard, the print data of an invoice's delivery note and of an order's warehouse order and the
-' exchange-rate list's import. The ids come as the program sends them: one id or a comma-separated list (xNiz,
-' ZagIDs, nizID, ZagID, Niz, stavkaID).
+' transfer with its receiving side), a new document made from an order (FaktServis_SnimanjeNoveFakture), a copied
+' document's lines, a customer order made by its wizard, the print data of an invoice's delivery note and of an
+' order's warehouse order and the exchange-rate list's import. The ids come as the program sends them: one id or a
+' comma-separated list (xNiz, ZagIDs, nizID, ZagID, Niz, stavkaID).
 Partial Public Class Store
 
     Private Shared ReadOnly RobnaBrisanja As String() = {"DeleteZag", "DeleteZagFakt", "DeleteZagFaktVise", "DeleteZagPredRn", "DeleteZagPri", "DeleteSta", "DeleteStaPri"}
@@ -27,6 +27,24 @@ Partial Public Class Store
             Dim zag = ds.Tables("Zaglavlje")
             If Not zag.Columns.Contains("RMZ_POS_STATUS") Then zag.Columns.Add("RMZ_POS_STATUS", GetType(Short)) : zag.Rows(0)("RMZ_POS_STATUS") = 1S
             NoviDokument(firma, ds.Tables("Zaglavlje").Rows(0), ds.Tables("Stavke").Rows.Cast(Of DataRow)(), {({"RMS_IZLAZ", "RMS_ULAZ"})})
+            Return New Dictionary(Of String, Object) From {{"", ""}}
+        End If
+        ' A copy (or storno) of an invoice's lines (SnimiStaPrekoCopy): the lines of the old header under the new one, their
+        ' quantities and amounts (RMS_ULAZ..., RMS_IZLAZ...) times Koeficijent (1 a copy, -1 a storno).
+        If op.Name = "SnimiStaPrekoCopy" Then
+            SyncLock _lock
+                Dim ds = Kept(firma, "Robno", True)
+                Dim stavke = RobnaTabela(ds, "tblRMSta")
+                For Each r In stavke.Select("RMZ_ID = " & CInt(ulaz("oldID")))
+                    Dim n = stavke.NewRow()
+                    n.ItemArray = r.ItemArray
+                    n(0) = NajveciId(ds) + 1 : n("RMZ_ID") = CInt(ulaz("NewZagID"))
+                    For Each c In stavke.Columns.Cast(Of DataColumn)().Where(Function(x) (x.ColumnName.StartsWith("RMS_ULAZ") OrElse x.ColumnName.StartsWith("RMS_IZLAZ")) AndAlso x.DataType Is GetType(Decimal) AndAlso Not IsDBNull(r(x)))
+                        n(c) = CDec(r(c)) * CDec(ulaz("Koeficijent"))
+                    Next
+                    stavke.Rows.Add(n)
+                Next
+            End SyncLock
             Return New Dictionary(Of String, Object) From {{"", ""}}
         End If
         ' A customer order's warehouse order (PrintNalogSkladistuIzNarudzbe): the order's print data (PrintNarudzba) and each

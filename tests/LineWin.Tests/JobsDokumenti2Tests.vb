@@ -49,8 +49,8 @@ Public Class JobsDokumenti2Tests
         pisi("SkladCijene_Stream", "tblSkladCijene", {"SKC_SKLADISTE", "SKC_SIFRA", "SKC_NC", "SKC_CIJENABEZ", "SKC_CIJENASA", "SKC_AKTIVNO", "SKC_WEB_IDE"},
              {New Object() {1, "A1", "8", "10", "11.70", "true", "true"}, New Object() {1, "A2", "4", "5", "5.85", "true", "true"}, New Object() {2, "A1", "8", "10", "11.70", "true", "true"}, New Object() {3, "A1", "8", "10", "11.70", "true", "true"}, New Object() {3, "A2", "4", "5", "5.85", "true", "true"}})
         pisi("Tarife", "tblTarife", {"TAR_BROJ", "TAR_NAZIV", "TAR_POSTO", "TAR_Aktivno"}, {New Object() {"E", "PDV 17%", 17, 1}})
-        ' Two ways of payment (the order's header names one).
-        pisi("NaciniPlacanja", "tblNaciniPlacanja", {"NP_ID", "NP_NAZIV", "NP_AKTIVNO"}, {New Object() {1, "Gotovina", 1}, New Object() {2, "Virman", 1}})
+        ' Two ways of payment (the order's header names one; a storno starts from the kind's default, NP_TIP 0 cash, 3 transfer).
+        pisi("NaciniPlacanja", "tblNaciniPlacanja", {"NP_ID", "NP_NAZIV", "NP_AKTIVNO", "NP_TIP"}, {New Object() {1, "Gotovina", 1, 0}, New Object() {2, "Virman", 1, 3}})
         ' Two exchange rates the server keeps.
         pisi("KursnaLista", "tblKursnaLista", {"KL_ID", "KL_VALUTA", "KL_DATUMOD", "KL_KURS"},
              {New Object() {1, "EUR", "2026-01-01T00:00:00", "1.95583"}, New Object() {2, "USD", "2026-01-01T00:00:00", "1.8"}})
@@ -482,6 +482,45 @@ Public Class JobsDokumenti2Tests
             Dim a = f.MdiChildren.OfType(Of AutoFakturePregledForm)().Single()
             a.Close()
             ZatvoriPoruke(Sub() s.Close())
+        End Using
+    End Sub
+
+    ' The invoices' services copy and storno (list menu: cm_kopiranje, cm_KreirajStornoDok) of an invoice made from an
+    ' order (A1 2, A2 3): each makes a new invoice with the next number, focused, whose lines are the original's (5
+    ' out), for the storno with the opposite sign (-5); a new screen lists the three invoices.
+    <Fact>
+    Public Sub InvoiceCopyAndStornoMakeNewInvoicesWithItsLines()
+        Sifre()
+        Narudzba()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim nar = Kupaca(f, f.rpVP, f.btnVPNarudzbeKupaca)
+            Assert.True(SacekajDok(Function() nar.GVZag.RowCount = 1 AndAlso nar.GVSta.RowCount = 2))
+            Assert.Equal(0, ZatvoriPoruke(Sub() KlikStavke(nar.btnServisFaktura)))
+            ZatvoriPoruke(Sub() nar.Close())
+            Dim fak = Otvori(Of FaktureForm)(f, f.rpVP, f.btnVPFakture)
+            h = fak.Handle
+            Ucitana(fak)
+            Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso fak.GVSta.RowCount = 2))
+            Dim izlaz = Function() Enumerable.Range(0, fak.GVSta.RowCount).Sum(Function(i) CDec(fak.GVSta.GetRowCellValue(i, fak.colRMS_IZLAZ)))
+            Dim n = 1
+            For Each par In {Tuple.Create(fak.cm_kopiranje, 5D), Tuple.Create(fak.cm_KreirajStornoDok, -5D)}
+                fak.GVZag.FocusedRowHandle = fak.GVZag.LocateByValue(0, fak.colRMZ_DOK, "000001")
+                Assert.True(SacekajDok(Function() fak.GVSta.RowCount = 2 AndAlso izlaz() = 5D))
+                Assert.Equal(0, ZatvoriPoruke(Sub() par.Item1.PerformClick()))
+                n += 1
+                Assert.Equal(n, fak.GVZag.RowCount)
+                Assert.Equal(CInt(n).ToString("000000"), fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_DOK))
+                Assert.True(SacekajDok(Function() fak.GVSta.RowCount = 2 AndAlso izlaz() = par.Item2))
+            Next
+            Sacekaj(5)
+            ZatvoriPoruke(Sub() fak.Close())
+            fak = Otvori(Of FaktureForm)(f, f.rpVP, f.btnVPFakture)
+            h = fak.Handle
+            Ucitana(fak)
+            Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 3))
+            Sacekaj(5)
+            ZatvoriPoruke(Sub() fak.Close())
         End Using
     End Sub
 
