@@ -39,7 +39,8 @@ Partial Public Class Store
                     Dim kljuc = t.Columns(0).ColumnName
                     Dim staro = CInt(If(IsDBNull(red(kljuc)), 0, red(kljuc)))
                     Dim novo = staro
-                    If novo <= 0 Then
+                    ' A new header (isNew) gets a new id, also when it carries a kept one (a copied or storno invoice keeps its original's).
+                    If novo <= 0 OrElse (op.Name = "SaveZag" AndAlso True.Equals(vrijednost("isNew"))) Then
                         novo = NajveciId(ds) + 1
                         red(kljuc) = novo
                     End If

@@ -511,7 +511,13 @@ Public Class JobsDokumenti2Tests
                 n += 1
                 Assert.Equal(n, fak.GVZag.RowCount)
                 Assert.Equal(CInt(n).ToString("000000"), fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_DOK))
-                Assert.True(SacekajDok(Function() fak.GVSta.RowCount = 2 AndAlso izlaz() = par.Item2))
+                ' The new invoice's lines, as the screen reads them when it is focused again.
+                Dim novi = fak.GVZag.FocusedRowHandle
+                fak.GVZag.FocusedRowHandle = fak.GVZag.LocateByValue(0, fak.colRMZ_DOK, "000001")
+                Sacekaj(5)
+                fak.GVZag.FocusedRowHandle = novi
+                SacekajDok(Function() fak.GVSta.RowCount = 2 AndAlso izlaz() = par.Item2)
+                Assert.Equal("2|" & par.Item2, fak.GVSta.RowCount & "|" & izlaz())
             Next
             Sacekaj(5)
             ZatvoriPoruke(Sub() fak.Close())
