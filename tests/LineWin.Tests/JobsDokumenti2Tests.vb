@@ -521,7 +521,10 @@ Public Class JobsDokumenti2Tests
             Next
             Sacekaj(5)
             ZatvoriPoruke(Sub() fak.Close())
-            fak = Otvori(Of FaktureForm)(f, f.rpVP, f.btnVPFakture)
+        End Using
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim fak = Otvori(Of FaktureForm)(f, f.rpVP, f.btnVPFakture)
             h = fak.Handle
             Ucitana(fak)
             Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 3))
