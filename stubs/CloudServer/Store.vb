@@ -150,6 +150,9 @@ Partial Public Class Store
         ' More goods inquiries from the same documents: min/max, best sellers, value cards, sales by partner, inventories' stock, material used (Upiti.vb).
         Dim upiti = Me.Upiti(op, firma, ulaz)
         If upiti IsNot Nothing Then Return upiti
+        ' The goods documents' deletes, a document made from an order and the rate import (Dokumenti.vb).
+        Dim brisanje = Dokument(op, firma, ulaz)
+        If brisanje IsNot Nothing Then Return brisanje
         ' The goods documents' headers and lines (Roba.vb).
         Dim roba = Robno(op, firma, ulaz)
         If roba IsNot Nothing Then Return roba

@@ -1,0 +1,154 @@
+' Stand-in cloud server: the deletes of the goods documents that Roba.vb keeps (a header goes with its lines, a
+' transfer with its receiving side), a new document made from an order (FaktServis_SnimanjeNoveFakture), a copied
+' document's lines, a customer order made by its wizard, the print data of an invoice's delivery note and of an
+' order's warehouse order and the exchange-rate list's import. The ids come as the program sends them: one id or a
+' comma-separated list (xNiz, ZagIDs, nizID, ZagID, Niz, stavkaID).
+Partial Public Class Store
+
+    Private Shared ReadOnly RobnaBrisanja As String() = {"DeleteZag", "DeleteZagFakt", "DeleteZagFaktVise", "DeleteZagPredRn", "DeleteZagPri", "DeleteSta", "DeleteStaPri"}
+
+    ''' <summary>The answer of one of the operations above, or Nothing for any other operation.</summary>
+    Private Function Dokument(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        ' The central bank's list is out of the stand-in's reach: the import adds no rate, and the rates kept (Snimi_KursnaLista)
+        ' are what the program's refresh after the import reads.
+        If op.Name = "Import_KursnaLista" Then Return New Dictionary(Of String, Object) From {{"", True}, {"sMessage", ""}}
+        ' A document from an order's header and lines (tables tblRMZag, tblRMSta): lines made from an order (izNarudzbeJe)
+        ' go out of the warehouse, the order's quantity and amounts (RMS_ULAZ...) become the document's (RMS_IZLAZ...).
+        If op.Name = "FaktServis_SnimanjeNoveFakture" AndAlso op.Contract = "ICloudRM" Then
+            Dim xDS = CType(ulaz("xDS"), DataSet)
+            Dim premjesti = If(True.Equals(ulaz("izNarudzbeJe")), {"", "VPV", "MPV"}.Select(Function(k) {"RMS_ULAZ" & k, "RMS_IZLAZ" & k}).ToArray(), New String()() {})
+            Return New Dictionary(Of String, Object) From {{"", NoviDokument(firma, xDS.Tables("tblRMZag").Rows(0), xDS.Tables("tblRMSta").Rows.Cast(Of DataRow)(), premjesti)}, {"sMsg", ""}}
+        End If
+        ' The customer orders' wizard (NarudzbeKupacaWizardKreiranje): an order from its header (table Zaglavlje) and the codes
+        ' and quantities entered (Stavke: RMS_SIFRA, RMS_IZLAZ); an order keeps its quantity in RMS_ULAZ, as its own screen saves it.
+        If op.Name = "NarudzbeKupacaWizardKreiranje" Then
+            Dim ds = CType(ulaz("xDS"), DataSet)
+            ' A new order's status is the first (1), as the order screen's new header starts.
+            Dim zag = ds.Tables("Zaglavlje")
+            If Not zag.Columns.Contains("RMZ_POS_STATUS") Then zag.Columns.Add("RMZ_POS_STATUS", GetType(Short)) : zag.Rows(0)("RMZ_POS_STATUS") = 1S
+            NoviDokument(firma, ds.Tables("Zaglavlje").Rows(0), ds.Tables("Stavke").Rows.Cast(Of DataRow)(), {({"RMS_IZLAZ", "RMS_ULAZ"})})
+            Return New Dictionary(Of String, Object) From {{"", ""}}
+        End If
+        ' A copy (or storno) of an invoice's lines (SnimiStaPrekoCopy): the lines of the old header under the new one, their
+        ' quantities and amounts (RMS_ULAZ..., RMS_IZLAZ...) times Koeficijent (1 a copy, -1 a storno).
+        If op.Name = "SnimiStaPrekoCopy" Then
+            SyncLock _lock
+                Dim ds = Kept(firma, "Robno", True)
+                Dim stavke = RobnaTabela(ds, "tblRMSta")
+                For Each r In stavke.Select("RMZ_ID = " & CInt(ulaz("oldID")))
+                    Dim n = stavke.NewRow()
+                    n.ItemArray = r.ItemArray
+                    n(0) = NajveciId(ds) + 1 : n("RMZ_ID") = CInt(ulaz("NewZagID"))
+                    For Each c In stavke.Columns.Cast(Of DataColumn)().Where(Function(x) (x.ColumnName.StartsWith("RMS_ULAZ") OrElse x.ColumnName.StartsWith("RMS_IZLAZ")) AndAlso x.DataType Is GetType(Decimal) AndAlso Not IsDBNull(r(x)))
+                        n(c) = CDec(r(c)) * CDec(ulaz("Koeficijent"))
+                    Next
+                    stavke.Rows.Add(n)
+                Next
+            End SyncLock
+            Return New Dictionary(Of String, Object) From {{"", ""}}
+        End If
+        ' A customer order's warehouse order (PrintNalogSkladistuIzNarudzbe): the order's print data (PrintNarudzba) and each
+        ' article's stock in the order's warehouse (STANJE: the kept lines in less out; orders and pro-formas move none).
+        If op.Name = "PrintNalogSkladistuIzNarudzbe" Then
+            Dim ispis = CType(Obradi(New Operacija With {.Name = "PrintNarudzba", .Contract = op.Contract}, New Dictionary(Of String, Object) From {{"FirmaID", firma}, {"FazID", ulaz("RMZID")}})(""), DataSet)
+            Dim t = ispis.Tables("Faktura")
+            t.Columns.Add("STANJE", GetType(Decimal))
+            SyncLock _lock
+                Dim ds = Kept(firma, "Robno", True)
+                Dim zaglavlja = RobnaTabela(ds, "tblRMZag").Rows.Cast(Of DataRow)().Where(Function(z) Not {1, 3}.Contains(CInt(If(IsDBNull(z("RMZ_VD")), 0, z("RMZ_VD"))) \ 10)).ToDictionary(Function(z) Convert.ToString(z("RMZ_ID")))
+                Dim broj = Function(r As DataRow, k As String) If(IsDBNull(r(k)), 0D, CDec(r(k)))
+                For Each red As DataRow In t.Rows
+                    red("STANJE") = RobnaTabela(ds, "tblRMSta").Rows.Cast(Of DataRow)().Where(Function(x) zaglavlja.ContainsKey(Convert.ToString(x("RMZ_ID"))) AndAlso Convert.ToString(x("RMS_SIFRA")) = Convert.ToString(red("ARTIKAL_SIFRA")) AndAlso
+                                                                                            Convert.ToString(zaglavlja(Convert.ToString(x("RMZ_ID")))("RMZ_SKLADISTE")) = Convert.ToString(red("KONTO"))).Sum(Function(x) broj(x, "RMS_ULAZ") - broj(x, "RMS_IZLAZ"))
+                Next
+            End SyncLock
+            Return New Dictionary(Of String, Object) From {{"", ispis}}
+        End If
+        ' A goods invoice's print data (PrintFaktura, the delivery note's and warehouse order's): as a service invoice's (IspisFakture),
+        ' with what the delivery note reads besides: the line's purchase price and location, the header's way of delivery
+        ' and whether it is free, the article's country of origin.
+        If op.Name = "PrintFaktura" AndAlso op.Contract = "ICloudRM" Then
+            Dim ispis = IspisFakture(firma, CInt(ulaz("FazID")))
+            Dim t = ispis.Tables("Faktura")
+            For Each k In {"NC", "RMZ_ISPORUKA_NACIN", "RMZ_ISPORUKA_BESPLATNA"}
+                t.Columns.Add(k, GetType(Decimal))
+            Next
+            t.Columns.Add("LOKACIJA") : t.Columns.Add("ART_ZEMLJAPORIJEKLA")
+            SyncLock _lock
+                Dim ds = Kept(firma, "Robno", True)
+                Dim z = RobnaTabela(ds, "tblRMZag").Select("RMZ_ID = " & CInt(ulaz("FazID"))).FirstOrDefault()
+                Dim stavke = RobnaTabela(ds, "tblRMSta").Select("RMZ_ID = " & CInt(ulaz("FazID")))
+                Dim artikli = Redovi(Kept(firma, "Artikli", False))
+                Dim broj = Function(r As DataRow, k As String) If(r Is Nothing OrElse Not r.Table.Columns.Contains(k) OrElse IsDBNull(r(k)), 0D, Convert.ToDecimal(r(k)))
+                For i = 0 To t.Rows.Count - 1
+                    Dim a = artikli.FirstOrDefault(Function(x) Convert.ToString(x("ART_SIFRA")) = Convert.ToString(stavke(i)("RMS_SIFRA")))
+                    t.Rows(i)("NC") = broj(stavke(i), "RMS_NC") : t.Rows(i)("LOKACIJA") = ""
+                    t.Rows(i)("RMZ_ISPORUKA_NACIN") = broj(z, "RMZ_ISPORUKA_NACIN") : t.Rows(i)("RMZ_ISPORUKA_BESPLATNA") = broj(z, "RMZ_ISPORUKA_BESPLATNA")
+                    t.Rows(i)("ART_ZEMLJAPORIJEKLA") = If(a IsNot Nothing AndAlso a.Table.Columns.Contains("ART_ZEMLJAPORIJEKLA"), a("ART_ZEMLJAPORIJEKLA"), DBNull.Value)
+                Next
+            End SyncLock
+            Return New Dictionary(Of String, Object) From {{"", ispis}}
+        End If
+        If op.Contract <> "ICloudRM" OrElse Not RobnaBrisanja.Contains(op.Name) Then Return Nothing
+        Dim niz = ulaz.Where(Function(p) {"xNiz", "ZagIDs", "nizID", "ZagID", "zagID", "Niz", "stavkaID"}.Contains(p.Key)).Select(Function(p) Convert.ToString(p.Value)).FirstOrDefault()
+        Dim ids = If(niz, "").Split(","c).Select(Function(x) x.Trim()).Where(Function(x) x <> "").ToList()
+        SyncLock _lock
+            Dim ds = Kept(firma, "Robno", True)
+            Dim zaglavlja = RobnaTabela(ds, "tblRMZag"), stavke = RobnaTabela(ds, "tblRMSta")
+            Dim jeStavka = op.Name.StartsWith("DeleteSta")
+            Dim t = If(jeStavka, stavke, zaglavlja)
+            ' A transfer's receiving side names the deleted one (RMZ_OTAC_ID, RMS_OTACID).
+            Dim otac = If(jeStavka, "RMS_OTACID", "RMZ_OTAC_ID")
+            Dim brisani = t.Rows.Cast(Of DataRow)().Where(Function(r) ids.Contains(Convert.ToString(r(0))) OrElse
+                                                              (op.Name.EndsWith("Pri") AndAlso t.Columns.Contains(otac) AndAlso ids.Contains(Convert.ToString(r(otac))))).ToList()
+            Dim zagIds = brisani.Select(Function(r) Convert.ToString(r(0))).ToList()
+            For Each r In brisani
+                t.Rows.Remove(r)
+            Next
+            If Not jeStavka Then
+                For Each r In stavke.Rows.Cast(Of DataRow)().Where(Function(x) zagIds.Contains(Convert.ToString(x("RMZ_ID")))).ToList()
+                    stavke.Rows.Remove(r)
+                Next
+            End If
+        End SyncLock
+        If op.ReturnType Is GetType(String) Then Return New Dictionary(Of String, Object) From {{"", ""}}
+        If op.ReturnType Is Nothing Then Return New Dictionary(Of String, Object)
+        Return Odgovor(op, New Dictionary(Of String, Object))
+    End Function
+
+    ''' <summary>
+    ''' A new document from a header row and its line rows: its kind (RMZ_VD) as sent, the next number of that kind in the
+    ''' warehouse and year (six digits, as DajMiNoviBrojFakture), new ids; each pair of premjesti moves a line's value from
+    ''' its first column to its second. Gives the new header's id.
+    ''' </summary>
+    Private Function NoviDokument(firma As String, z As DataRow, redovi As IEnumerable(Of DataRow), premjesti As String()()) As Integer
+        Dim novi As Integer
+        SyncLock _lock
+            Dim ds = Kept(firma, "Robno", True)
+            Dim zaglavlja = RobnaTabela(ds, "tblRMZag"), stavke = RobnaTabela(ds, "tblRMSta")
+            Dim red = zaglavlja.NewRow()
+            For Each c As DataColumn In z.Table.Columns
+                If zaglavlja.Columns.Contains(c.ColumnName) Then red(c.ColumnName) = z(c)
+            Next
+            novi = NajveciId(ds) + 1
+            red(0) = novi
+            Dim isti = zaglavlja.Rows.Cast(Of DataRow)().Where(Function(r) Convert.ToString(r("RMZ_SKLADISTE")) = Convert.ToString(red("RMZ_SKLADISTE")) AndAlso Convert.ToString(r("RMZ_VD")) = Convert.ToString(red("RMZ_VD")) AndAlso
+                                                                    Not IsDBNull(r("RMZ_DATDOK")) AndAlso Not IsDBNull(red("RMZ_DATDOK")) AndAlso CDate(r("RMZ_DATDOK")).Year = CDate(red("RMZ_DATDOK")).Year)
+            red("RMZ_DOK") = (isti.Select(Function(r) CInt(Val(Convert.ToString(r("RMZ_DOK"))))).DefaultIfEmpty(0).Max() + 1).ToString("000000")
+            zaglavlja.Rows.Add(red)
+            For Each s As DataRow In redovi
+                Dim n = stavke.NewRow()
+                For Each c As DataColumn In s.Table.Columns
+                    If stavke.Columns.Contains(c.ColumnName) Then n(c.ColumnName) = s(c)
+                Next
+                n(0) = NajveciId(ds) + 1 : n("RMZ_ID") = novi
+                For Each k In premjesti
+                    n(k(1)) = n(k(0)) : n(k(0)) = 0D
+                Next
+                stavke.Rows.Add(n)
+            Next
+        End SyncLock
+        Return novi
+    End Function
+
+End Class
