@@ -8,8 +8,8 @@ Imports System.Reflection
 
 Partial Public Class Store
 
-    Private Shared ReadOnly RobnaZaglavlja As String() = {"PopulateGridKalkZag", "PopulateGridNivInvZag", "PopulateGridPrijenosniceZag", "PopulateGridOstaliZag", "PopulateGridFaktZagByte", "PopulateGridNarKupacaZag"}
-    Private Shared ReadOnly RobneStavke As String() = {"PopulateGridKalkSta", "PopulateGridNivelacijeStaByte", "PopulateGridInventureStaByte", "PopulateGridPrijenosniceSta", "PopulateGridOstaliSta", "PopulateGridFaktSta", "PopulateGridNarKupacaSta", "PopulateGridNarDobavSta"}
+    Private Shared ReadOnly RobnaZaglavlja As String() = {"PopulateGridKalkZag", "PopulateGridNivInvZag", "PopulateGridPrijenosniceZag", "PopulateGridOstaliZag", "PopulateGridFaktZagByte", "PopulateGridNarKupacaZag", "PopulateGridRNServisiZag"}
+    Private Shared ReadOnly RobneStavke As String() = {"PopulateGridKalkSta", "PopulateGridNivelacijeStaByte", "PopulateGridInventureStaByte", "PopulateGridPrijenosniceSta", "PopulateGridOstaliSta", "PopulateGridFaktSta", "PopulateGridNarKupacaSta", "PopulateGridNarDobavSta", "PopulateGridRNServisiSta"}
 
     ''' <summary>The answer of a goods-document operation, or Nothing for any other operation.</summary>
     Private Function Robno(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
@@ -94,8 +94,8 @@ Partial Public Class Store
                     ' One header or line (Niz: its id).
                     If Convert.ToString(r(0)) <> Convert.ToString(vrijednost("Niz")) Then Continue For
                 ElseIf zaglavlja Then
-                    ' Warehouse 0: the supplier orders' list, of every warehouse.
-                    If Convert.ToString(vrijednost("Konto")) <> "0" AndAlso Convert.ToString(r("RMZ_SKLADISTE")) <> Convert.ToString(vrijednost("Konto")) Then Continue For
+                    ' Warehouse 0: the supplier orders' list, of every warehouse; none (""): the service work orders', of every warehouse.
+                    If Not {"0", ""}.Contains(Convert.ToString(vrijednost("Konto"))) AndAlso Convert.ToString(r("RMZ_SKLADISTE")) <> Convert.ToString(vrijednost("Konto")) Then Continue For
                     If Not {Nothing, "", "0"}.Contains(Convert.ToString(vrijednost("VD"))) AndAlso Convert.ToString(r("RMZ_VD")) <> Convert.ToString(vrijednost("VD")) Then Continue For
                 ElseIf Convert.ToString(r("RMZ_ID")) <> Convert.ToString(If(vrijednost("ZagID"), If(vrijednost("ID_ili_Skladiste"), vrijednost("ID")))) Then
                     Continue For

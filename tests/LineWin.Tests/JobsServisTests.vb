@@ -1,0 +1,171 @@
+Imports System.ComponentModel
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports LineWin
+
+' The jobs of the vehicle service (SV), construction (BUILD) and real estate (REAL) pages and the service work orders
+' of the VP/PRO pages not run before: the main window started as after sign-in, the page's licence flag given by the
+' test, the ribbon click of MainForm opens the screen (its Load raised, as a shown main window raises it), the screen
+' takes two items and once a mistake its code checks, and the stand-in cloud server (stubs/CloudServer, in-process on
+' 127.0.0.1) keeps what was saved; the program's own reload reads it back.
+Public Class JobsServisTests
+    Implements IDisposable
+
+    Private ReadOnly server As CloudServer.Server
+
+    Public Sub New()
+        ' The code lists' local copies in a folder of these tests' own.
+        gMyDocFolder = Dokumenti.Value & "\"
+        Prijavi()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, Podaci(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        SacekajUcitavanja()
+        server.Stop()
+        GL_ROBNO = 0 : GL_PRO = 0 : GL_REAL = 0 : GL_BUILD = 0 : GL_SERVISI = 0
+    End Sub
+
+    Private Shared ReadOnly Dokumenti As New Lazy(Of String)(Function()
+                                                                 Dim d = Path.Combine(Path.GetTempPath(), "JobsServisDocs")
+                                                                 If Directory.Exists(d) Then Directory.Delete(d, True)
+                                                                 Return d
+                                                             End Function)
+
+    ''' <summary>The server's data the program has no save of here: warehouses and rights, partners, articles and prices, a cost centre, the firm.</summary>
+    Private Shared Function Podaci() As String
+        Dim folder = Path.Combine(Path.GetTempPath(), "JobsServis_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Dim pisi = Sub(porodica As String, tabela As String, kolone As String(), redovi As Object()())
+                       Dim ds As New DataSet(porodica)
+                       Dim t = ds.Tables.Add(tabela)
+                       For Each k In kolone
+                           t.Columns.Add(k)
+                       Next
+                       For Each r In redovi
+                           t.Rows.Add(r)
+                       Next
+                       ds.WriteXml(Path.Combine(folder, porodica & ".xml"), XmlWriteMode.IgnoreSchema)
+                   End Sub
+        pisi("Sklad", "tblSklad", {"SKL_ID", "SKL_NAZIV", "SKL_VRSTA_SKLADISTA", "SKL_AKTIVNO", "SKH_OBRJED"},
+             {New Object() {1, "Servis dijelovi", 1, 1, "1"}, New Object() {2, "Servis prodavnica", 2, 1, "1"}})
+        pisi("SkladUserRights", "tblSkladUserRights", {"SUR_ID", "SUR_USERID", "SUR_SKLADISTE", "SUR_VRSTAPRAVA"},
+             Enumerable.Range(1, 2).Select(Function(i) New Object() {i, GetUser.UserID, i, 4}).ToArray())
+        pisi("Partneri", "tblPartneri", {"P_SIFRA", "P_NAZIV", "P_TIP", "P_Aktivno"},
+             {New Object() {"K1", "Kupac d.o.o.", "1", 1}, New Object() {"K2", "Prevoz d.o.o.", "1", 1}, New Object() {"S1", "Serviser Marko", "256", 1}})
+        pisi("Tarife", "tblTarife", {"TAR_BROJ", "TAR_NAZIV", "TAR_POSTO"}, {New Object() {"E", "PDV 17%", "17"}})
+        pisi("ObrJed", "tblObrJed", {"OJ_ID", "OJ_NAZIV", "OJ_Aktivno"}, {New Object() {"1", "Centrala", 1}})
+        pisi("Artikli", "tblArtikli", {"ART_SIFRA", "ART_NAZIV", "ART_JM", "ART_GRUPA", "ART_TARIFA", "ART_VRSTA", "ART_AKTIVNO"},
+             {New Object() {"D1", "Filter ulja", "kom", "1", "E", "0", "true"}, New Object() {"D2", "Motorno ulje 5W30", "l", "1", "E", "0", "true"}})
+        pisi("SkladCijene_Stream", "tblSkladCijene", {"SKC_SKLADISTE", "SKC_SIFRA", "SKC_NC", "SKC_CIJENABEZ", "SKC_CIJENASA", "SKC_AKTIVNO", "SKC_WEB_IDE", "SKC_MINMARZA"},
+             (From s In {1, 2} From a In {({"D1", "8.00", "10.00", "11.70"}), ({"D2", "6.00", "8.00", "9.36"})} Select New Object() {s, a(0), a(1), a(2), a(3), "true", "true", "0"}).ToArray())
+        pisi("MojaFirma", "MojaFirma", {"FirmaIme", "DomVal", "RTF", "USistemuPDV"}, {New Object() {"Firma d.o.o.", "KM", "", "true"}})
+        Return folder
+    End Function
+
+    ''' <summary>Lets the main window's code-list loads on worker threads finish.</summary>
+    Private Shared Sub SacekajUcitavanja()
+        Dim najvise, io, slobodno As Integer
+        Threading.ThreadPool.GetMaxThreads(najvise, io)
+        Sacekaj(5)
+        SacekajDok(Function()
+                       Threading.ThreadPool.GetAvailableThreads(slobodno, io)
+                       Return najvise - slobodno <= 1
+                   End Function)
+    End Sub
+
+    ''' <summary>The main window as the program starts it for the signed-in user, the code lists refreshed, then the licence flags of the pages.</summary>
+    Private Shared Function Glavna() As MainForm
+        gAutoLoginKorisnik = "admin"
+        gAutoLoginPassword = "admin123"
+        Dim f As New MainForm
+        ZatvoriPoruke(Sub() f.Show())
+        SacekajUcitavanja()
+        classSklad.QueueSklad(1)
+        classSklad.QueueSkladUserRights(1)
+        classPartneri.QueuePartneri(1)
+        classObrJed.QueueObrJed(1)
+        classArtikal.QueueArtikli(1)
+        classCjenovnik.QueueSkladCijene_Stream(1)
+        classTarife.QueueTarife(1)
+        OsvjeziMojaFirma(gFirmaGUID)
+        GL_ROBNO = 1 : GL_PRO = 1 : GL_REAL = 1 : GL_BUILD = 1 : GL_SERVISI = 1
+        f.DefinicijaPravaPoLicenci()
+        SacekajUcitavanja()
+        Return f
+    End Function
+
+    ''' <summary>The screen a ribbon command of the shown main window opens (its Load comes with it).</summary>
+    Private Shared Function Pokreni(Of T As Form)(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As T
+        Dim h = f.Handle
+        ' The command is the page's item of its caption with no submenu (a group of the same caption holds it: VP "Servisi").
+        Dim svi = Function(items As ToolStripItemCollection) items.OfType(Of ToolStripMenuItem)()
+        Dim stranica = svi(CType(f.RibonAplikacije, MenuStrip).Items).Single(Function(x) x.Text = strana.Text)
+        Dim stavke As New List(Of ToolStripMenuItem)
+        Dim obidji As Action(Of ToolStripItemCollection) = Sub(items)
+                                                               For Each mi In svi(items)
+                                                                   If mi.Text = komanda.Caption AndAlso mi.DropDownItems.Count = 0 Then stavke.Add(mi)
+                                                                   obidji(mi.DropDownItems)
+                                                               Next
+                                                           End Sub
+        obidji(stranica.DropDownItems)
+        stavke.First().PerformClick()
+        Dim s = f.MdiChildren.OfType(Of T)().Last()
+        Sacekaj(3)
+        Return s
+    End Function
+
+    ''' <summary>A field as a person fills it: the text, then leaving it (Validating, Validated); False when it keeps the focus.</summary>
+    Private Shared Function Upisi(ByVal polje As Control, ByVal tekst As String) As Boolean
+        polje.Text = tekst
+        Dim e As New CancelEventArgs()
+        GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(polje, New Object() {e})
+        If Not e.Cancel Then GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(polje, New Object() {EventArgs.Empty})
+        Return Not e.Cancel
+    End Function
+
+    Private Shared Function Redovi(ByVal g As DevExpress.XtraGrid.Views.Grid.GridView) As List(Of DataRow)
+        Return Enumerable.Range(0, g.RowCount).Select(Function(r) g.GetDataRow(r)).ToList()
+    End Function
+
+    ' A service work order (VP page): the header without its client is refused with a warning; with client, servicer and
+    ' warehouse it saves; two lines (parts with quantities) save under it; the PRO page's command opens the same screen,
+    ' whose reload reads the order and its two lines back.
+    <Fact>
+    Public Sub RadniNalogServisaSavesAnOrderWithTwoLinesAndWarnsOfAMissingClient()
+        Using f = Glavna()
+            Dim n = Pokreni(Of RadniNalogServisaForm)(f, f.rpVP, f.btnVPRNServisa)
+            Assert.True(SacekajDok(Function() n.GCZag.DataSource IsNot Nothing AndAlso n.btnNovoZaglavlje.Enabled))
+            Klik(n.btnNovoZaglavlje)
+            Assert.True(Upisi(n.txtServiser, "S1"))
+            n.LookUpSkladistaNa.EditValue = 1S
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(n.btnSnimiZag)))
+            Assert.True(Upisi(n.txtNarucilac, "K1"))
+            Assert.Equal("Kupac d.o.o.", n.lbnNarucilac.Text)
+            n.txtOznaka.Text = "SA-123-BC"
+            Klik(n.btnSnimiZag)
+            Assert.True(SacekajDok(Function() n.GVZag.RowCount = 1 AndAlso CInt(n.GVZag.GetFocusedRowCellValue(n.colRMZ_ID)) > 0))
+            Klik(n.btnNovaStavka)
+            For Each s In {({"D1", 1D}), ({"D2", 4.5D})}
+                Assert.True(Upisi(n.txtSifra, s(0)))
+                n.ceKolicina.EditValue = s(1)
+                Klik(n.btnSnimiSta)
+            Next
+            Klik(n.btnOtkaziSta)
+            Assert.True(SacekajDok(Function() Redovi(n.GVSta).All(Function(r) CInt(r("RMS_ID")) > 0)))
+            n.Close()
+            n = Pokreni(Of RadniNalogServisaForm)(f, f.rpPRO, f.btnPRORNServisa)
+            Assert.True(SacekajDok(Function() n.GVZag.RowCount = 1))
+            Assert.Equal("K1", CStr(n.GVZag.GetFocusedRowCellValue(n.colRMZ_PARTNER)))
+            Assert.Equal("S1", CStr(n.GVZag.GetFocusedRowCellValue(n.colRMZ_PRIMALAC)))
+            Assert.True(SacekajDok(Function() n.GVSta.RowCount = 2))
+            Dim stavke = Redovi(n.GVSta).ToDictionary(Function(r) CStr(r("RMS_SIFRA")), Function(r) CDec(r("RMS_IZLAZ")))
+            Assert.Equal(4.5D, stavke("D2"))
+            Assert.Equal(1D, stavke("D1"))
+            n.Close()
+        End Using
+    End Sub
+
+End Class
