@@ -394,6 +394,7 @@ Partial Public Class BuildPonudeForm
                 isNew = True
 
                 clZag = New classBuildPonudeZag
+                zagID = 0
 
                 ' The new number is taken for the current account and current year.
                 txtBroj.Text = clZag.DajMiNoviBrojPonude(_Konto, Year(Now))

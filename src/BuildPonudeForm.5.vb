@@ -73,7 +73,9 @@ Partial Public Class BuildPonudeForm
         dr("PON_NAPOMENA") = txtNapomena.Text
         dr("P_NAZIV") = lbnPartner.Text
 
-        classBuildPonudeZag.Snimi(isNew, dr, Msg)
+        Dim novaPonuda = classBuildPonudeZag.Snimi(isNew, dr, Msg)
+        ' A new header takes the id the server gave it.
+        If isNew Then zagID = novaPonuda : dr("PON_ID") = zagID
 
         ' A new header row joins the grid only after Snimi, and it is found again by zagID so it
         ' can take focus.

@@ -259,9 +259,9 @@ Public Class classSklad
         For Each s As DataRowView In dv
             Dim skl As Integer = CInt(s("SKL_ID"))
             Dim pravo As Short = 0
-            If PoPravima Then
-                If Not prava.TryGetValue(skl, pravo) OrElse pravo = 0 Then Continue For
-            End If
+            ' Each node carries the user's right on its warehouse (the screens' edits read it); PoPravima leaves out those without one.
+            prava.TryGetValue(skl, pravo)
+            If PoPravima AndAlso pravo = 0 Then Continue For
             id += 1
             dt.Rows.Add(id, 0, skl, s("SKL_ID") & " - " & NullToPrazno(s("SKL_NAZIV")), pravo, False)
         Next

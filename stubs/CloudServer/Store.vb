@@ -113,6 +113,8 @@ Partial Public Class Store
         ' items are those whose VZ_ID is its header's id (ZagID).
         If op.Name.StartsWith("Vauceri_") Then porodica = If(op.Name.EndsWith("Sta") OrElse op.Name.EndsWith("Stavku"), "VauceriSta", "VauceriZag")
         If op.Name = "Vauceri_PopulateGridSta" Then ulaz("VZ_ID") = ulaz("ZagID")
+        ' The construction offers' lines are read apart from their headers (Ponude_SnimiZag, Ponude_PopulateGirdZag: Ponude).
+        If op.Name = "Ponude_PopulateGirdSta" Then porodica = "PonudeSta"
         ' The volunteers' payroll headers and items (VOL_SnimiZag, VOL_SnimiSta ...) are kept apart (seed VOLZag, VOLSta);
         ' a header's items are those whose VZ_ID is its id (ZagID).
         If op.Name.StartsWith("VOL_") Then porodica = If(op.Name.EndsWith("Sta", StringComparison.OrdinalIgnoreCase), "VOLSta", "VOLZag")

@@ -50,9 +50,9 @@ Public Class JobsServisTests
                        ds.WriteXml(Path.Combine(folder, porodica & ".xml"), XmlWriteMode.IgnoreSchema)
                    End Sub
         pisi("Sklad", "tblSklad", {"SKL_ID", "SKL_NAZIV", "SKL_VRSTA_SKLADISTA", "SKL_AKTIVNO", "SKH_OBRJED"},
-             {New Object() {1, "Servis dijelovi", 1, 1, "1"}, New Object() {2, "Servis prodavnica", 2, 1, "1"}})
+             {New Object() {1, "Servis dijelovi", 1, 1, "1"}, New Object() {2, "Servis prodavnica", 2, 1, "1"}, New Object() {3, "Gradiliste Centar", 3, 1, "1"}})
         pisi("SkladUserRights", "tblSkladUserRights", {"SUR_ID", "SUR_USERID", "SUR_SKLADISTE", "SUR_VRSTAPRAVA"},
-             Enumerable.Range(1, 2).Select(Function(i) New Object() {i, GetUser.UserID, i, 4}).ToArray())
+             Enumerable.Range(1, 3).Select(Function(i) New Object() {i, GetUser.UserID, i, 4}).ToArray())
         pisi("Partneri", "tblPartneri", {"P_SIFRA", "P_NAZIV", "P_TIP", "P_Aktivno"},
              {New Object() {"K1", "Kupac d.o.o.", "1", 1}, New Object() {"K2", "Prevoz d.o.o.", "1", 1}, New Object() {"S1", "Serviser Marko", "256", 1}})
         pisi("Tarife", "tblTarife", {"TAR_BROJ", "TAR_NAZIV", "TAR_POSTO"}, {New Object() {"E", "PDV 17%", "17"}})
@@ -165,6 +165,33 @@ Public Class JobsServisTests
             Assert.Equal(4.5D, stavke("D2"))
             Assert.Equal(1D, stavke("D1"))
             n.Close()
+        End Using
+    End Sub
+
+    ' A construction offer (BUILD page) in the production warehouse the tree opens on: one without a partner is refused
+    ' with a warning; two with partner and name save; a new screen's reload lists both with their partners.
+    <Fact>
+    Public Sub BuildPonudeSavesTwoOffersAndWarnsOfAMissingPartner()
+        Using f = Glavna()
+            Dim p = Pokreni(Of BuildPonudeForm)(f, f.rpBuild, f.buildPonude)
+            Assert.Equal(3, CInt(p.TLV.FocusedNode.GetValue(p.tlvSKL_KONTO)))
+            For Each par In {({"1/26", "Stambena zgrada A", "K1"}), ({"2/26", "Poslovni objekt B", "K2"}), ({"3/26", "Garaza", ""})}
+                Klik(p.btnNovoZaglavlje)
+                Assert.True(p.pnlZag.Visible)
+                If p.txtBroj.Text = "" Then p.txtBroj.Text = par(0)
+                p.txtNaziv.Text = par(1)
+                Assert.True(Upisi(p.txtPartner, par(2)))
+                Assert.Equal(If(par(2) = "", 1, 0), ZatvoriPoruke(Sub() Klik(p.btnSnimiZag)))
+                If par(2) = "" Then Klik(p.btnOtkaziZag)
+            Next
+            Assert.Equal(2, p.GVZag.RowCount)
+            p.Close()
+            p = Pokreni(Of BuildPonudeForm)(f, f.rpBuild, f.buildPonude)
+            Dim ponude = Redovi(p.GVZag)
+            Assert.Equal({"Poslovni objekt B", "Stambena zgrada A"}, ponude.Select(Function(r) CStr(r("PON_NAZIV"))).OrderBy(Function(x) x))
+            Assert.Equal("K2", CStr(ponude.Single(Function(r) CStr(r("PON_NAZIV")) = "Poslovni objekt B")("PON_PARTNER")))
+            Assert.Equal(2, ponude.Select(Function(r) CInt(r("PON_ID"))).Distinct().Count())
+            p.Close()
         End Using
     End Sub
 
