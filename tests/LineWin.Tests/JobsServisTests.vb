@@ -195,4 +195,58 @@ Public Class JobsServisTests
         End Using
     End Sub
 
+    ''' <summary>A property (real estate object) saved through its own screen on the REAL page.</summary>
+    Private Shared Sub RealObjekat(ByVal f As MainForm, ByVal id As String, ByVal naziv As String)
+        Dim o = Otvori(Of RealObjektiForm)(f, f.rpREAL, f.realObjekti)
+        Klik(o.btnNovi)
+        o.txtID.Text = id
+        o.txtNaziv.Text = naziv
+        o.cboSkladiste.EditValue = 2
+        Klik(o.btnPrintaj)
+        o.Close()
+    End Sub
+
+    ' A lease contract (REAL page) of a property: one without its tenant is refused with a warning; two with tenant,
+    ' kind of business, billing and status save; a new screen's reload lists the property's two contracts with their
+    ' tenants, and none under another property.
+    <Fact>
+    Public Sub RealUgovoriSavesTwoContractsOfAPropertyAndWarnsOfAMissingTenant()
+        Using f = Glavna()
+            RealObjekat(f, "1", "Poslovni centar")
+            RealObjekat(f, "2", "Stambena zgrada")
+            Dim v = Otvori(Of VrstaDjelatnostiForm)(f, f.rpREAL, f.realVrsteDjelatnosti)
+            Klik(v.btnNovi)
+            CType(v.GCUredi.DataSource, DataTable).Rows(0)(1) = "Trgovina"
+            Klik(v.btnSnimi)
+            v.Close()
+            Dim u = Otvori(Of RealUgovoriForm)(f, f.rpREAL, f.realUgovori)
+            u.GWObjekti.FocusedRowHandle = Redovi(u.GWObjekti).FindIndex(Function(r) CStr(r("OB_ID")) = "1")
+            Dim djelatnost = CType(u.cboVrstaDjelatnosti.Properties.DataSource, DataTable).Rows(0)("VD_ID")
+            Dim otvoren = False
+            For Each par In {({"U-1", "K1"}), ({"U-2", ""}), ({"U-2", "K2"})}
+                ' A refused contract stays open for its missing field.
+                If Not otvoren Then Klik(u.btnNovi)
+                u.txtBroj.Text = par(0)
+                u.deDatum.EditValue = Today
+                u.deDatumPocetka.EditValue = Today
+                u.txtPartner.Text = par(1)
+                GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(u.txtPartner, New Object() {EventArgs.Empty})
+                u.cboVrstaDjelatnosti.EditValue = djelatnost
+                u.cboVrstaFakturisanja.EditValue = 0S
+                u.cboStatus.EditValue = 1S
+                Assert.Equal(If(par(1) = "", 1, 0), ZatvoriPoruke(Sub() Klik(u.btnPrintaj)))
+                otvoren = par(1) = ""
+            Next
+            u.Close()
+            u = Otvori(Of RealUgovoriForm)(f, f.rpREAL, f.realUgovori)
+            u.GWObjekti.FocusedRowHandle = Redovi(u.GWObjekti).FindIndex(Function(r) CStr(r("OB_ID")) = "1")
+            Dim ugovori = Redovi(u.GView)
+            Assert.Equal({"U-1", "U-2"}, ugovori.Select(Function(r) CStr(r("UG_BROJUGOVORA"))).OrderBy(Function(x) x))
+            Assert.Equal("K2", CStr(ugovori.Single(Function(r) CStr(r("UG_BROJUGOVORA")) = "U-2")("UG_ZAKUPACID")))
+            u.GWObjekti.FocusedRowHandle = Redovi(u.GWObjekti).FindIndex(Function(r) CStr(r("OB_ID")) = "2")
+            Assert.Equal(0, u.GView.RowCount)
+            u.Close()
+        End Using
+    End Sub
+
 End Class
