@@ -157,6 +157,9 @@ Partial Public Class Store
         If pomocni IsNot Nothing Then Return pomocni
         Dim reversi = Revers(op, firma, ulaz)
         If reversi IsNot Nothing Then Return reversi
+        ' The real-estate contracts' Eurostat entries (Servis.vb).
+        Dim eurostat = Servis(op, firma, ulaz)
+        If eurostat IsNot Nothing Then Return eurostat
         ' The ledger's lines (CloudGK): SnimiStavku keeps them and PopulateGrid reads the same family.
         If op.Contract = "ICloudGK" AndAlso {"SnimiStavku", "PopulateGrid"}.Contains(op.Name) Then porodica = "GKStavke"
         ' The answers below come from the kept lines; while none are kept, these operations are answered as any other.

@@ -249,4 +249,49 @@ Public Class JobsServisTests
         End Using
     End Sub
 
+    ' The Eurostat (price index) entries of lease contracts (REAL page): two contracts saved through their screen; an
+    ' entry of a date and amount saved for both selected contracts; each contract's entries show it, and a second entry
+    ' saved for the focused one alone shows under it only.
+    <Fact>
+    Public Sub RealEurostatSavesAnIndexEntryForEachSelectedContract()
+        Using f = Glavna()
+            RealObjekat(f, "1", "Poslovni centar")
+            Dim v = Otvori(Of VrstaDjelatnostiForm)(f, f.rpREAL, f.realVrsteDjelatnosti)
+            Klik(v.btnNovi)
+            CType(v.GCUredi.DataSource, DataTable).Rows(0)(1) = "Trgovina"
+            Klik(v.btnSnimi)
+            v.Close()
+            Dim u = Otvori(Of RealUgovoriForm)(f, f.rpREAL, f.realUgovori)
+            For Each par In {({"U-1", "K1"}), ({"U-2", "K2"})}
+                Klik(u.btnNovi)
+                u.txtBroj.Text = par(0)
+                u.deDatum.EditValue = Today
+                u.deDatumPocetka.EditValue = Today
+                u.txtPartner.Text = par(1)
+                u.cboVrstaDjelatnosti.EditValue = CType(u.cboVrstaDjelatnosti.Properties.DataSource, DataTable).Rows(0)("VD_ID")
+                u.cboVrstaFakturisanja.EditValue = 0S
+                u.cboStatus.EditValue = 1S
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(u.btnPrintaj)))
+            Next
+            u.Close()
+            Dim e = Otvori(Of RealEurostatForm)(f, f.rpREAL, f.realEurostat)
+            Dim ugovori = Redovi(e.GVUgovori)
+            Assert.Equal({"U-1", "U-2"}, ugovori.Select(Function(r) CStr(r("UG_BROJUGOVORA"))).OrderBy(Function(x) x))
+            Dim naUgovor = Sub(broj As String) e.GVUgovori.FocusedRowHandle = ugovori.FindIndex(Function(r) CStr(r("UG_BROJUGOVORA")) = broj)
+            naUgovor("U-1")
+            e.GVUgovori.SelectAll()
+            e.deDatum.EditValue = New Date(Today.Year, 1, 1)
+            e.seIznos.EditValue = 2.5D
+            Assert.Equal(2, e.Snimi())
+            e.GVUgovori.ClearSelection()
+            e.GVUgovori.SelectRow(e.GVUgovori.FocusedRowHandle)
+            e.seIznos.EditValue = 3.1D
+            Klik(e.btnSnimi)
+            Assert.Equal({2.5D, 3.1D}, Redovi(e.GView).Select(Function(r) CDec(r("EU_IZNOS"))).OrderBy(Function(x) x))
+            naUgovor("U-2")
+            Assert.Equal(2.5D, CDec(Redovi(e.GView).Single()("EU_IZNOS")))
+            e.Close()
+        End Using
+    End Sub
+
 End Class
