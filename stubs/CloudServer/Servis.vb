@@ -1,11 +1,20 @@
 ' Stand-in cloud server: the real-estate contracts' Eurostat (price index) entries (RealEurostatForm). The contracts it
 ' lists are the kept lease contracts (family Ugovori, as RealUgovoriForm saves them); a save keeps one entry (date,
 ' amount, applied on save) for each contract of its list (NizID, else the focused one, ID) as a row of tblEurostat of
-' the family "Eurostat"; a contract's entries are those of its id.
+' the family "Eurostat"; a contract's entries are those of its id. The construction norms' look-ups of a material or a
+' machine (Norme_GetMat, Norme_GetMas) give its name as the material and machine lists keep it (families Materijal, Masine).
 Partial Public Class Store
 
     ''' <summary>The answer of a Eurostat operation, or Nothing for any other operation.</summary>
     Private Function Servis(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        If op.Contract = "ICloudBuild" AndAlso (op.Name = "Norme_GetMat" OrElse op.Name = "Norme_GetMas") Then
+            Dim pre = If(op.Name = "Norme_GetMat", "MAT_", "MAS_")
+            SyncLock _lock
+                Dim lista = Kept(firma, If(pre = "MAT_", "Materijal", "Masine"), False)
+                Dim red = If(lista Is Nothing OrElse lista.Tables.Count = 0, Nothing, lista.Tables(0).Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) Convert.ToString(r(pre & "ID")) = Convert.ToString(ulaz("Sifra"))))
+                Return New Dictionary(Of String, Object) From {{"", If(red Is Nothing, "", Convert.ToString(red(pre & "NAZIV")))}, {"sMessage", ""}}
+            End SyncLock
+        End If
         If op.Contract <> "ICloudReal" OrElse Not {"Eurostat_PopulateUgovori", "Eurostat_PopulateEurostat", "EuroStat_Snimi"}.Contains(op.Name) Then Return Nothing
         SyncLock _lock
             Dim ds = Kept(firma, "Eurostat", True)

@@ -22,7 +22,8 @@ Partial Public Class Store
     Private Shared ReadOnly IstaPorodica As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase) From {
         {"Artikal", "Artikli"}, {"GridNormativiZag", "ZagNormativi"}, {"GridNormativiSta", "StaNormativi"}, {"Cijena", "SkladCijene_Stream"}, {"StalnaSredstva", "Stalna"},
         {"VrstaNaloga", "VrsteNaloga"}, {"Drzava", "Drzave"}, {"NacinPlacanja", "NaciniPlacanja"}, {"ArtikliGrupe", "GrupeArtikala"},
-        {"Politike", "DownloadPolitike"}, {"Politike_New_DT", "DownloadPolitike"}, {"GrupuKarticu", "GrupeKartica"}}
+        {"Politike", "DownloadPolitike"}, {"Politike_New_DT", "DownloadPolitike"}, {"GrupuKarticu", "GrupeKartica"},
+        {"NormeMat", "NormeMaterijal"}, {"NormeMas", "NormeMasine"}}
 
     ' company -> family -> kept data
     Private ReadOnly _podaci As New Dictionary(Of String, Dictionary(Of String, DataSet))(StringComparer.OrdinalIgnoreCase)
@@ -133,6 +134,8 @@ Partial Public Class Store
         If op.Contract = "ICloudBuild" AndAlso op.Name.StartsWith("Norme_PopulateGrid") Then
             porodica = If(op.Name.StartsWith("Norme_PopulateGridNorme"), "Norme", "Norme" & op.Name.Substring(18))
             If porodica = "Norme" Then ulaz("NOR_VRSTARADAID") = ulaz("currObjekat")
+            ' A norm's materials and machines: those of its id.
+            If porodica = "NormeMaterijal" OrElse porodica = "NormeMasine" Then ulaz("NOR_ID") = ulaz("currObjekat")
         End If
         Dim firma = ulaz.Where(Function(p) p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) >= 0 AndAlso TypeOf p.Value Is String).Select(Function(p) CStr(p.Value)).FirstOrDefault()
         If firma Is Nothing Then firma = ""

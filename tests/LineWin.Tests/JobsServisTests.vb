@@ -61,6 +61,10 @@ Public Class JobsServisTests
              {New Object() {"D1", "Filter ulja", "kom", "1", "E", "0", "true"}, New Object() {"D2", "Motorno ulje 5W30", "l", "1", "E", "0", "true"}})
         pisi("SkladCijene_Stream", "tblSkladCijene", {"SKC_SKLADISTE", "SKC_SIFRA", "SKC_NC", "SKC_CIJENABEZ", "SKC_CIJENASA", "SKC_AKTIVNO", "SKC_WEB_IDE", "SKC_MINMARZA"},
              (From s In {1, 2} From a In {({"D1", "8.00", "10.00", "11.70"}), ({"D2", "6.00", "8.00", "9.36"})} Select New Object() {s, a(0), a(1), a(2), a(3), "true", "true", "0"}).ToArray())
+        ' The construction work types, materials and machines the norms name (the program reads the work types, it has no save of them).
+        pisi("NormeVrsteRadova", "tblVrsteRadova", {"VR_ID", "VR_NAZIV"}, {New Object() {"03", "Zemljani radovi"}, New Object() {"04", "Betonski radovi"}})
+        pisi("Materijal", "tblMaterijal", {"MAT_ID", "MAT_NAZIV", "MAT_JM"}, {New Object() {"M01", "Cement", "kg"}, New Object() {"M02", "Armatura", "t"}})
+        pisi("Masine", "tblMasine", {"MAS_ID", "MAS_NAZIV", "MAS_JM", "MAS_CIJENA"}, {New Object() {"B1", "Bager", "h", "85"}})
         pisi("MojaFirma", "MojaFirma", {"FirmaIme", "DomVal", "RTF", "USistemuPDV"}, {New Object() {"Firma d.o.o.", "KM", "", "true"}})
         Return folder
     End Function
@@ -291,6 +295,56 @@ Public Class JobsServisTests
             naUgovor("U-2")
             Assert.Equal(2.5D, CDec(Redovi(e.GView).Single()("EU_IZNOS")))
             e.Close()
+        End Using
+    End Sub
+
+    ' A construction norm's materials and machines (BUILD page, norms): norm 0301 of work type 03 and a second one; a
+    ' material without its code is refused with a warning; two materials and a machine save under 0301; a new screen's
+    ' reload shows them under 0301 and none under 0302.
+    <Fact>
+    Public Sub BuildNormeSavesTheMaterialsAndMachinesOfANorm()
+        Using f = Glavna()
+            Dim n As BuildNormeForm = Nothing
+            Assert.Equal(0, ZatvoriPoruke(Sub() n = Pokreni(Of BuildNormeForm)(f, f.rpBuild, f.buildNormativi)))
+            Dim naVrstu = Sub(id As String) n.GVVrste.FocusedRowHandle = Redovi(n.GVVrste).FindIndex(Function(r) CStr(r("VR_ID")) = id)
+            Dim naNormu = Sub(id As String) n.GVNorme.FocusedRowHandle = Redovi(n.GVNorme).FindIndex(Function(r) CStr(r("NOR_ID")) = id)
+            Dim napusti = Sub(c As Control) GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+            naVrstu("03")
+            For Each par In {({"0301", "Iskop zemlje"}), ({"0302", "Nasipanje sljunka"})}
+                Klik(n.btnNewNorma)
+                n.txtNormaSifra.Text = par(0)
+                n.txtNormaOpis.Text = par(1)
+                n.txtNormaJM.Text = "m3"
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(n.btnSaveNorma)))
+            Next
+            naNormu("0301")
+            Klik(n.btnNewMaterijal)
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(n.btnSaveMat)))
+            For Each par In {({"M01", 1.2D}), ({"M02", 0.05D})}
+                Klik(n.btnNewMaterijal)
+                n.txtMat.Text = par(0)
+                napusti(n.txtMat)
+                n.ceNormativ.EditValue = par(1)
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(n.btnSaveMat)))
+            Next
+            Klik(n.btnNewMas)
+            n.txtMas.Text = "B1"
+            napusti(n.txtMas)
+            n.ceNormativMas.EditValue = 0.1D
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(n.btnSaveMas)))
+            n.Close()
+            Assert.Equal(0, ZatvoriPoruke(Sub() n = Pokreni(Of BuildNormeForm)(f, f.rpBuild, f.buildNormativi)))
+            naVrstu("03")
+            naNormu("0301")
+            Dim materijali = Redovi(n.GVMaterijal)
+            Assert.Equal({"M01", "M02"}, materijali.Select(Function(r) CStr(r("MAT_ID"))).OrderBy(Function(x) x))
+            Assert.Equal("Cement", CStr(materijali.Single(Function(r) CStr(r("MAT_ID")) = "M01")("MAT_NAZIV")))
+            Assert.Equal(0.05D, CDec(materijali.Single(Function(r) CStr(r("MAT_ID")) = "M02")("NM_NORMATIV")))
+            Assert.Equal("B1", CStr(Redovi(n.GVMas).Single()("MAS_ID")))
+            naNormu("0302")
+            Assert.Equal(0, n.GVMaterijal.RowCount)
+            Assert.Equal(0, n.GVMas.RowCount)
+            n.Close()
         End Using
     End Sub
 
