@@ -27,7 +27,7 @@ Partial Public Class SVVozila
         colVRSTA = Kolona("colVRSTA", "VRSTA", 4)
         colTREN_MOTOR = Kolona("colTREN_MOTOR", "TREN_MOTOR", 5)
         colTREN_VLASNIK = Kolona("colTREN_VLASNIK", "TREN_VLASNIK", 6)
-        colTREN_VOZAC = Kolona("colTREN_VOZAC", "TREN_VOZAC", 7)
+        colTREN_VOZAC = Kolona("colTREN_VOZAC", "VOZAC", 7)
         colAUT_GODINAPROIZVODNJE = Kolona("colAUT_GODINAPROIZVODNJE", "AUT_GODINAPROIZVODNJE", 8)
         colAUT_KUBIKAZA = Kolona("colAUT_KUBIKAZA", "AUT_KUBIKAZA", 9)
         colAUT_SNAGA = Kolona("colAUT_SNAGA", "AUT_SNAGA", 10)

@@ -3,6 +3,10 @@
 ' amount, applied on save) for each contract of its list (NizID, else the focused one, ID) as a row of tblEurostat of
 ' the family "Eurostat"; a contract's entries are those of its id. The construction norms' look-ups of a material or a
 ' machine (Norme_GetMat, Norme_GetMas) give its name as the material and machine lists keep it (families Materijal, Masine).
+' The service's vehicles (SVVozila): a save (Vozila_Snimi) keeps the vehicle and its plates, engines, owners, drivers and
+' history under its id (family "Vozila", each part a table with AUT_ID); the list gives each vehicle with its model, body
+' and kind names and its latest plate, engine, owner and driver; a load gives its parts; the model, body and kind
+' look-ups read what SVMarkeVozila, SVKaroserija and SVVrsteVozila keep.
 Partial Public Class Store
 
     ''' <summary>The answer of a Eurostat operation, or Nothing for any other operation.</summary>
@@ -15,6 +19,7 @@ Partial Public Class Store
                 Return New Dictionary(Of String, Object) From {{"", If(red Is Nothing, "", Convert.ToString(red(pre & "NAZIV")))}, {"sMessage", ""}}
             End SyncLock
         End If
+        If op.Contract = "ICloudServisiVozila" AndAlso op.Name.StartsWith("Vozila_") Then Return Vozila(op, firma, ulaz)
         If op.Contract <> "ICloudReal" OrElse Not {"Eurostat_PopulateUgovori", "Eurostat_PopulateEurostat", "EuroStat_Snimi"}.Contains(op.Name) Then Return Nothing
         SyncLock _lock
             Dim ds = Kept(firma, "Eurostat", True)
@@ -49,6 +54,118 @@ Partial Public Class Store
                 izlaz(p.Name) = Napravi(p.Type, p.Name, pogled, VrstaOperacije.Citanje, Nothing, ulaz(p.Name))
             Next
             Return izlaz
+        End SyncLock
+    End Function
+
+    Private Shared ReadOnly DijeloviVozila As String() = {"Vozila", "Tablice", "Motor", "Vlasnici", "Vozaci", "Historija"}
+
+    ''' <summary>The answer of a vehicle operation (Vozila_*), or Nothing for one not written here.</summary>
+    Private Function Vozila(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        Dim tablica = Function(porodica As String) As DataTable
+                          Dim k = Kept(firma, porodica, False)
+                          Return If(k Is Nothing OrElse k.Tables.Count = 0, New DataTable(porodica), k.Tables(0))
+                      End Function
+        Dim naziv = Function(t As DataTable, kljuc As String, id As Object, polje As String) As String
+                        If Not t.Columns.Contains(kljuc) Then Return ""
+                        Dim r = t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x(kljuc)) = Convert.ToString(id))
+                        Return If(r Is Nothing, "", Convert.ToString(r(polje)))
+                    End Function
+        ' A make's model as the vehicle screen names it: make, type and model.
+        Dim modeli = Function() As DataTable
+                         Dim tipovi = tablica("TipVozila"), marke = tablica("MarkeVozila")
+                         Dim t As New DataTable("Marka")
+                         t.Columns.Add("MO_ID", GetType(Integer)) : t.Columns.Add("PraviNaziv")
+                         For Each m As DataRow In tablica("ModelVozila").Rows
+                             Dim tip = If(tipovi.Columns.Contains("TV_ID"), tipovi.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("TV_ID")) = Convert.ToString(m("MO_TIPID"))), Nothing)
+                             Dim marka = If(tip Is Nothing, "", naziv(marke, "MV_ID", tip("TV_MARKAID"), "MV_NAZIV"))
+                             t.Rows.Add(m("MO_ID"), String.Join(" ", {marka, If(tip Is Nothing, "", Convert.ToString(tip("TV_NAZIV"))), Convert.ToString(m("MO_NAZIV"))}.Where(Function(x) x <> "")))
+                         Next
+                         Return t
+                     End Function
+        SyncLock _lock
+            Dim ds = Kept(firma, "Vozila", True)
+            Dim pogled As New DataSet("DS")
+            Select Case op.Name
+                Case "Vozila_Snimi"
+                    Dim poslano = CType(ulaz("DS"), DataSet)
+                    Dim id = CInt(ulaz("ID_MinusJedanNovi"))
+                    If id <= 0 Then id = If(ds.Tables.Contains("Vozila"), ds.Tables("Vozila").Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("AUT_ID"))).DefaultIfEmpty(0).Max(), 0) + 1
+                    For i = 0 To Math.Min(poslano.Tables.Count, DijeloviVozila.Length) - 1
+                        Dim dio = poslano.Tables(i)
+                        If Not ds.Tables.Contains(DijeloviVozila(i)) Then
+                            Dim nova = dio.Clone()
+                            nova.TableName = DijeloviVozila(i)
+                            If Not nova.Columns.Contains("AUT_ID") Then nova.Columns.Add("AUT_ID", GetType(Integer))
+                            ds.Tables.Add(nova)
+                        End If
+                        Dim t = ds.Tables(DijeloviVozila(i))
+                        For Each r In t.Select("AUT_ID = " & id)
+                            t.Rows.Remove(r)
+                        Next
+                        For Each r As DataRow In dio.Rows
+                            Dim n = t.NewRow()
+                            For Each c As DataColumn In dio.Columns
+                                If t.Columns.Contains(c.ColumnName) Then n(c.ColumnName) = r(c)
+                            Next
+                            n("AUT_ID") = id
+                            t.Rows.Add(n)
+                        Next
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", id}, {"sMessage", ""}}
+                Case "Vozila_Load"
+                    ' The vehicle and its parts, the history twice (the screen shows it on two pages).
+                    For Each ime In DijeloviVozila.Concat({"Historija"})
+                        Dim t = If(ds.Tables.Contains(ime), ds.Tables(ime), New DataTable(ime))
+                        Dim k = t.Clone()
+                        If t.Columns.Contains("AUT_ID") Then
+                            For Each r In t.Select("AUT_ID = " & CInt(ulaz("ID")))
+                                k.ImportRow(r)
+                            Next
+                        End If
+                        k.TableName = ime & pogled.Tables.Count
+                        pogled.Tables.Add(k)
+                    Next
+                Case "Vozila_PopulateMarka"
+                    pogled.Tables.Add(modeli())
+                Case "Vozila_PopulateOblik", "Vozila_PopulateVrsta"
+                    pogled.Tables.Add(tablica(If(op.Name = "Vozila_PopulateOblik", "Karoserija", "VrsteVozila")).Copy())
+                Case "Vozila_PopulateGrid"
+                    Dim t = If(ds.Tables.Contains("Vozila"), ds.Tables("Vozila").Copy(), New DataTable("Vozila"))
+                    If Not t.Columns.Contains("AUT_ID") Then t.Columns.Add("AUT_ID", GetType(Integer))
+                    ' The vehicle's columns the screen writes into its list, also while none is kept.
+                    For Each k In {"AUT_MODELID", "AUT_OBLIKID", "AUT_VRSTAID", "AUT_GODINAPROIZVODNJE", "AUT_KUBIKAZA", "AUT_SNAGA"}
+                        If Not t.Columns.Contains(k) Then t.Columns.Add(k, GetType(Integer))
+                    Next
+                    For Each k In {"AUT_SASIJA", "AUT_KOMENTAR", "AUT_MJESTAZASJEDENJE", "AUT_BOJA", "AUT_SERVISNAKNJIZICA"}
+                        If Not t.Columns.Contains(k) Then t.Columns.Add(k)
+                    Next
+                    For Each k In {"MODEL", "OBLIK", "VRSTA", "TREN_TABLICA", "TREN_MOTOR", "TREN_VLASNIK", "VOZAC"}
+                        t.Columns.Add(k)
+                    Next
+                    ' The latest of a part: the vehicle's row of the latest date (without a date, the last entered).
+                    Dim zadnji = Function(dio As String, id As Object, polje As String, datum As String) As String
+                                     If Not ds.Tables.Contains(dio) Then Return ""
+                                     Dim redovi = ds.Tables(dio).Select("AUT_ID = " & CInt(id))
+                                     If redovi.Length = 0 Then Return ""
+                                     Dim r = If(datum Is Nothing, redovi.Last(), redovi.OrderBy(Function(x) If(IsDBNull(x(datum)), Date.MinValue, CDate(x(datum)))).Last())
+                                     Return Convert.ToString(r(polje))
+                                 End Function
+                    Dim marke = modeli()
+                    For Each r As DataRow In t.Rows
+                        r("MODEL") = naziv(marke, "MO_ID", r("AUT_MODELID"), "PraviNaziv")
+                        r("OBLIK") = naziv(tablica("Karoserija"), "OB_ID", r("AUT_OBLIKID"), "OB_NAZIV")
+                        r("VRSTA") = naziv(tablica("VrsteVozila"), "VV_ID", r("AUT_VRSTAID"), "VV_NAZIV")
+                        r("TREN_TABLICA") = zadnji("Tablice", r("AUT_ID"), "TA_BROJTABLICE", "TA_DATUM")
+                        r("TREN_MOTOR") = zadnji("Motor", r("AUT_ID"), "MOT_BROJMOTORA", "MOT_DATUMUGRADNJE")
+                        r("TREN_VLASNIK") = zadnji("Vlasnici", r("AUT_ID"), "VL_PARTNERID", "VL_DATUM")
+                        r("VOZAC") = zadnji("Vozaci", r("AUT_ID"), "VO_IME", Nothing)
+                    Next
+                    pogled.Tables.Add(t)
+                    Return New Dictionary(Of String, Object) From {{"", Zip.Spakuj(pogled)}}
+                Case Else
+                    Return Nothing
+            End Select
+            Return New Dictionary(Of String, Object) From {{"", Napravi(op.ReturnType, "Result", pogled, VrstaOperacije.Citanje, Nothing)}}
         End SyncLock
     End Function
 

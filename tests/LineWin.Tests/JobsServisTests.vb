@@ -65,6 +65,12 @@ Public Class JobsServisTests
         pisi("NormeVrsteRadova", "tblVrsteRadova", {"VR_ID", "VR_NAZIV"}, {New Object() {"03", "Zemljani radovi"}, New Object() {"04", "Betonski radovi"}})
         pisi("Materijal", "tblMaterijal", {"MAT_ID", "MAT_NAZIV", "MAT_JM"}, {New Object() {"M01", "Cement", "kg"}, New Object() {"M02", "Armatura", "t"}})
         pisi("Masine", "tblMasine", {"MAS_ID", "MAS_NAZIV", "MAS_JM", "MAS_CIJENA"}, {New Object() {"B1", "Bager", "h", "85"}})
+        ' The vehicle makes, types, models, bodies and kinds (as SVMarkeVozila, SVKaroserija, SVVrsteVozila save them).
+        pisi("MarkeVozila", "tbsMarkaVozila", {"MV_ID", "MV_NAZIV"}, {New Object() {1, "Volkswagen"}, New Object() {2, "Skoda"}})
+        pisi("TipVozila", "tbsTipoviVozila", {"TV_ID", "TV_MARKAID", "TV_NAZIV"}, {New Object() {1, 1, "Golf"}, New Object() {2, 2, "Octavia"}})
+        pisi("ModelVozila", "tbsModeliVozila", {"MO_ID", "MO_TIPID", "MO_NAZIV"}, {New Object() {1, 1, "Golf 8"}, New Object() {2, 2, "Octavia RS"}})
+        pisi("Karoserija", "tbsOblikVozila", {"OB_ID", "OB_NAZIV"}, {New Object() {1, "Limuzina"}, New Object() {2, "Karavan"}})
+        pisi("VrsteVozila", "tbsVrsteVozila", {"VV_ID", "VV_NAZIV"}, {New Object() {1, "Putnicko"}})
         pisi("MojaFirma", "MojaFirma", {"FirmaIme", "DomVal", "RTF", "USistemuPDV"}, {New Object() {"Firma d.o.o.", "KM", "", "true"}})
         Return folder
     End Function
@@ -345,6 +351,42 @@ Public Class JobsServisTests
             Assert.Equal(0, n.GVMaterijal.RowCount)
             Assert.Equal(0, n.GVMas.RowCount)
             n.Close()
+        End Using
+    End Sub
+
+    ' The service's vehicles (SV page): a vehicle without its chassis number is refused with a warning; two vehicles with
+    ' model, body, kind and a plate save; a new screen's list shows each with its model and plate, and the edit of one
+    ' loads its plate back.
+    <Fact>
+    Public Sub SVVozilaSavesTwoVehiclesWithTheirPlatesAndWarnsOfAMissingChassis()
+        Using f = Glavna()
+            Dim v = Pokreni(Of SVVozila)(f, f.rpSERVISI, f.btnSV_Vozila)
+            For Each par In {({"", "Siva", "", "1"}), ({"WVWZZZ1KZ", "Crna", "SA-123-BC", "1"}), ({"TMBJJ7NE", "Bijela", "E12-K-345", "2"})}
+                If Not v.PNL.Visible Then Klik(v.btnNovi)
+                v.txtSasija.Text = par(0)
+                v.txtBoja.Text = par(1)
+                v.cboMarka.EditValue = CInt(par(3))
+                v.cboOblik.EditValue = CInt(par(3))
+                v.cboVrsta.EditValue = 1
+                v.txtGodina.Text = "2019"
+                v.txtKubikaza.Text = "1598"
+                v.txtSnaga.Text = "85"
+                If par(2) <> "" Then CType(v.GCTablice.DataSource, DataTable).Rows.Add(par(2), Today)
+                Assert.Equal(If(par(0) = "", 1, 0), ZatvoriPoruke(Sub() Klik(v.btnPrintaj)))
+            Next
+            Assert.False(v.PNL.Visible)
+            v.Close()
+            v = Pokreni(Of SVVozila)(f, f.rpSERVISI, f.btnSV_Vozila)
+            Dim vozila = Redovi(v.GView)
+            Assert.Equal({"TMBJJ7NE", "WVWZZZ1KZ"}, vozila.Select(Function(r) CStr(r("AUT_SASIJA"))).OrderBy(Function(x) x))
+            Dim skoda = vozila.Single(Function(r) CStr(r("AUT_SASIJA")) = "TMBJJ7NE")
+            Assert.Equal({"E12-K-345", "Skoda Octavia Octavia RS", "Karavan"}, {CStr(skoda("TREN_TABLICA")), CStr(skoda("MODEL")), CStr(skoda("OBLIK"))})
+            v.GView.FocusedRowHandle = vozila.IndexOf(skoda)
+            Klik(v.btnIzmjeni)
+            Assert.Equal("Bijela", v.txtBoja.Text)
+            Assert.Equal("E12-K-345", CStr(CType(v.GCTablice.DataSource, DataTable).Rows.Cast(Of DataRow)().Single()("TA_BROJTABLICE")))
+            Klik(v.btnIzlaz)
+            v.Close()
         End Using
     End Sub
 
