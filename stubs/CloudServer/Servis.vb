@@ -6,7 +6,9 @@
 ' The service's vehicles (SVVozila): a save (Vozila_Snimi) keeps the vehicle and its plates, engines, owners, drivers and
 ' history under its id (family "Vozila", each part a table with AUT_ID); the list gives each vehicle with its model, body
 ' and kind names and its latest plate, engine, owner and driver; a load gives its parts; the model, body and kind
-' look-ups read what SVMarkeVozila, SVKaroserija and SVVrsteVozila keep.
+' look-ups read what SVMarkeVozila, SVKaroserija and SVVrsteVozila keep. The work orders' headers (SVNaloziZag) are kept
+' as sent (family NaloziZag); their list (of a kind, VS) names customer, vehicle and servicer; a vehicle is found by id or
+' plate with its latest owner, driver and last order; a new number counts the kind's orders of the year.
 Partial Public Class Store
 
     ''' <summary>The answer of a Eurostat operation, or Nothing for any other operation.</summary>
@@ -19,7 +21,7 @@ Partial Public Class Store
                 Return New Dictionary(Of String, Object) From {{"", If(red Is Nothing, "", Convert.ToString(red(pre & "NAZIV")))}, {"sMessage", ""}}
             End SyncLock
         End If
-        If op.Contract = "ICloudServisiVozila" AndAlso op.Name.StartsWith("Vozila_") Then Return Vozila(op, firma, ulaz)
+        If op.Contract = "ICloudServisiVozila" AndAlso (op.Name.StartsWith("Vozila_") OrElse op.Name.StartsWith("Nalozi_")) Then Return Vozila(op, firma, ulaz)
         If op.Contract <> "ICloudReal" OrElse Not {"Eurostat_PopulateUgovori", "Eurostat_PopulateEurostat", "EuroStat_Snimi"}.Contains(op.Name) Then Return Nothing
         SyncLock _lock
             Dim ds = Kept(firma, "Eurostat", True)
@@ -85,6 +87,40 @@ Partial Public Class Store
         SyncLock _lock
             Dim ds = Kept(firma, "Vozila", True)
             Dim pogled As New DataSet("DS")
+            ' The vehicles as their list shows them: with their model, body and kind names and their latest plate, engine, owner, driver.
+            Dim lista = Function() As DataTable
+                            Dim t = If(ds.Tables.Contains("Vozila"), ds.Tables("Vozila").Copy(), New DataTable("Vozila"))
+                            If Not t.Columns.Contains("AUT_ID") Then t.Columns.Add("AUT_ID", GetType(Integer))
+                            ' The vehicle's columns the screen writes into its list, also while none is kept.
+                            For Each k In {"AUT_MODELID", "AUT_OBLIKID", "AUT_VRSTAID", "AUT_GODINAPROIZVODNJE", "AUT_KUBIKAZA", "AUT_SNAGA"}
+                                If Not t.Columns.Contains(k) Then t.Columns.Add(k, GetType(Integer))
+                            Next
+                            For Each k In {"AUT_SASIJA", "AUT_KOMENTAR", "AUT_MJESTAZASJEDENJE", "AUT_BOJA", "AUT_SERVISNAKNJIZICA"}
+                                If Not t.Columns.Contains(k) Then t.Columns.Add(k)
+                            Next
+                            For Each k In {"MODEL", "OBLIK", "VRSTA", "TREN_TABLICA", "TREN_MOTOR", "TREN_VLASNIK", "VOZAC"}
+                                t.Columns.Add(k)
+                            Next
+                            ' The latest of a part: the vehicle's row of the latest date (without a date, the last entered).
+                            Dim zadnji = Function(dio As String, id As Object, polje As String, datum As String) As String
+                                             If Not ds.Tables.Contains(dio) Then Return ""
+                                             Dim redovi = ds.Tables(dio).Select("AUT_ID = " & CInt(id))
+                                             If redovi.Length = 0 Then Return ""
+                                             Dim r = If(datum Is Nothing, redovi.Last(), redovi.OrderBy(Function(x) If(IsDBNull(x(datum)), Date.MinValue, CDate(x(datum)))).Last())
+                                             Return Convert.ToString(r(polje))
+                                         End Function
+                            Dim marke = modeli()
+                            For Each r As DataRow In t.Rows
+                                r("MODEL") = naziv(marke, "MO_ID", r("AUT_MODELID"), "PraviNaziv")
+                                r("OBLIK") = naziv(tablica("Karoserija"), "OB_ID", r("AUT_OBLIKID"), "OB_NAZIV")
+                                r("VRSTA") = naziv(tablica("VrsteVozila"), "VV_ID", r("AUT_VRSTAID"), "VV_NAZIV")
+                                r("TREN_TABLICA") = zadnji("Tablice", r("AUT_ID"), "TA_BROJTABLICE", "TA_DATUM")
+                                r("TREN_MOTOR") = zadnji("Motor", r("AUT_ID"), "MOT_BROJMOTORA", "MOT_DATUMUGRADNJE")
+                                r("TREN_VLASNIK") = zadnji("Vlasnici", r("AUT_ID"), "VL_PARTNERID", "VL_DATUM")
+                                r("VOZAC") = zadnji("Vozaci", r("AUT_ID"), "VO_IME", Nothing)
+                            Next
+                            Return t
+                        End Function
             Select Case op.Name
                 Case "Vozila_Snimi"
                     Dim poslano = CType(ulaz("DS"), DataSet)
@@ -130,38 +166,70 @@ Partial Public Class Store
                 Case "Vozila_PopulateOblik", "Vozila_PopulateVrsta"
                     pogled.Tables.Add(tablica(If(op.Name = "Vozila_PopulateOblik", "Karoserija", "VrsteVozila")).Copy())
                 Case "Vozila_PopulateGrid"
-                    Dim t = If(ds.Tables.Contains("Vozila"), ds.Tables("Vozila").Copy(), New DataTable("Vozila"))
-                    If Not t.Columns.Contains("AUT_ID") Then t.Columns.Add("AUT_ID", GetType(Integer))
-                    ' The vehicle's columns the screen writes into its list, also while none is kept.
-                    For Each k In {"AUT_MODELID", "AUT_OBLIKID", "AUT_VRSTAID", "AUT_GODINAPROIZVODNJE", "AUT_KUBIKAZA", "AUT_SNAGA"}
-                        If Not t.Columns.Contains(k) Then t.Columns.Add(k, GetType(Integer))
-                    Next
-                    For Each k In {"AUT_SASIJA", "AUT_KOMENTAR", "AUT_MJESTAZASJEDENJE", "AUT_BOJA", "AUT_SERVISNAKNJIZICA"}
-                        If Not t.Columns.Contains(k) Then t.Columns.Add(k)
-                    Next
-                    For Each k In {"MODEL", "OBLIK", "VRSTA", "TREN_TABLICA", "TREN_MOTOR", "TREN_VLASNIK", "VOZAC"}
-                        t.Columns.Add(k)
-                    Next
-                    ' The latest of a part: the vehicle's row of the latest date (without a date, the last entered).
-                    Dim zadnji = Function(dio As String, id As Object, polje As String, datum As String) As String
-                                     If Not ds.Tables.Contains(dio) Then Return ""
-                                     Dim redovi = ds.Tables(dio).Select("AUT_ID = " & CInt(id))
-                                     If redovi.Length = 0 Then Return ""
-                                     Dim r = If(datum Is Nothing, redovi.Last(), redovi.OrderBy(Function(x) If(IsDBNull(x(datum)), Date.MinValue, CDate(x(datum)))).Last())
-                                     Return Convert.ToString(r(polje))
-                                 End Function
-                    Dim marke = modeli()
-                    For Each r As DataRow In t.Rows
-                        r("MODEL") = naziv(marke, "MO_ID", r("AUT_MODELID"), "PraviNaziv")
-                        r("OBLIK") = naziv(tablica("Karoserija"), "OB_ID", r("AUT_OBLIKID"), "OB_NAZIV")
-                        r("VRSTA") = naziv(tablica("VrsteVozila"), "VV_ID", r("AUT_VRSTAID"), "VV_NAZIV")
-                        r("TREN_TABLICA") = zadnji("Tablice", r("AUT_ID"), "TA_BROJTABLICE", "TA_DATUM")
-                        r("TREN_MOTOR") = zadnji("Motor", r("AUT_ID"), "MOT_BROJMOTORA", "MOT_DATUMUGRADNJE")
-                        r("TREN_VLASNIK") = zadnji("Vlasnici", r("AUT_ID"), "VL_PARTNERID", "VL_DATUM")
-                        r("VOZAC") = zadnji("Vozaci", r("AUT_ID"), "VO_IME", Nothing)
-                    Next
+                    Dim t = lista()
                     pogled.Tables.Add(t)
                     Return New Dictionary(Of String, Object) From {{"", Zip.Spakuj(pogled)}}
+                Case "Nalozi_GetVozilo", "Nalozi_GetVoziloByTablica"
+                    ' A vehicle by id or by one of its plates: its description (model and latest plate), latest owner (the
+                    ' customer) and driver, service book, the date of its latest order and what that order left undone.
+                    Dim vozilo As DataRow = Nothing
+                    If op.Name = "Nalozi_GetVozilo" Then
+                        vozilo = lista().Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) CInt(r("AUT_ID")) = CInt(ulaz("AutoID")))
+                    ElseIf ds.Tables.Contains("Tablice") Then
+                        Dim tablica1 = ds.Tables("Tablice").Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) String.Equals(Convert.ToString(r("TA_BROJTABLICE")), Convert.ToString(ulaz("Tablica")), StringComparison.OrdinalIgnoreCase))
+                        If tablica1 IsNot Nothing Then vozilo = lista().Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) CInt(r("AUT_ID")) = CInt(tablica1("AUT_ID")))
+                    End If
+                    Dim izlaz As New Dictionary(Of String, Object) From {{"rfVoziloOpis", ""}, {"rfKupacSifra", ""}, {"rfKupacNaziv", ""}, {"rfVozac", ""}, {"rfServisna", ""}, {"rfZadnjiServis", Date.MinValue}, {"rfNeuradjeno", ""}}
+                    If vozilo IsNot Nothing Then
+                        izlaz("rfVoziloOpis") = String.Join(" ", {Convert.ToString(vozilo("MODEL")), Convert.ToString(vozilo("TREN_TABLICA"))}.Where(Function(x) x <> ""))
+                        izlaz("rfKupacSifra") = Convert.ToString(vozilo("TREN_VLASNIK"))
+                        izlaz("rfKupacNaziv") = naziv(tablica("Partneri"), "P_SIFRA", vozilo("TREN_VLASNIK"), "P_NAZIV")
+                        izlaz("rfVozac") = Convert.ToString(vozilo("VOZAC"))
+                        izlaz("rfServisna") = Convert.ToString(vozilo("AUT_SERVISNAKNJIZICA"))
+                        Dim nalozi = Kept(firma, "NaloziZag", False)
+                        Dim zadnji = If(nalozi Is Nothing OrElse nalozi.Tables.Count = 0, Nothing, nalozi.Tables(0).Select("SEZ_AUTOID = " & CInt(vozilo("AUT_ID")), "SEZ_DATUM DESC").FirstOrDefault())
+                        If zadnji IsNot Nothing Then izlaz("rfZadnjiServis") = zadnji("SEZ_DATUM") : izlaz("rfNeuradjeno") = Convert.ToString(zadnji("SEZ_NEZAVRSENO"))
+                    End If
+                    izlaz("") = If(op.Name = "Nalozi_GetVozilo", CObj(""), CObj(If(vozilo Is Nothing, 0, CInt(vozilo("AUT_ID")))))
+                    Return izlaz
+                Case "Nalozi_SaveZag", "Nalozi_LoadZag", "Nalozi_PopulateGrid_Zag", "Nalozi_DajMiNoviBroj"
+                    ' The work orders' headers (SVNaloziZag): kept as sent (family NaloziZag), a new one under a new id.
+                    Dim nalozi = Kept(firma, "NaloziZag", True)
+                    If op.Name = "Nalozi_SaveZag" Then
+                        Dim poslan = CType(ulaz("DS"), DataSet).Tables(0)
+                        If nalozi.Tables.Count = 0 Then nalozi.Tables.Add(poslan.Clone())
+                        Dim z = nalozi.Tables(0)
+                        Dim id = CInt(ulaz("ZagID"))
+                        If id <= 0 Then id = z.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("SEZ_ID"))).DefaultIfEmpty(0).Max() + 1
+                        For Each r In z.Select("SEZ_ID = " & id)
+                            z.Rows.Remove(r)
+                        Next
+                        z.ImportRow(poslan.Rows(0))
+                        z.Rows(z.Rows.Count - 1)("SEZ_ID") = id
+                        Return New Dictionary(Of String, Object) From {{"", id}}
+                    End If
+                    Dim zaglavlja = If(nalozi.Tables.Count = 0, New DataTable("NaloziZag"), nalozi.Tables(0))
+                    If op.Name = "Nalozi_DajMiNoviBroj" Then
+                        Dim godina = CInt(ulaz("Godina"))
+                        Dim broj = zaglavlja.Rows.Cast(Of DataRow)().Count(Function(r) CInt(r("SEZ_VS")) = CInt(ulaz("VS")) AndAlso CDate(r("SEZ_DATUM")).Year = godina) + 1
+                        Return New Dictionary(Of String, Object) From {{"", broj & "/" & godina}}
+                    End If
+                    Dim k = zaglavlja.Clone()
+                    For Each r As DataRow In zaglavlja.Rows
+                        If If(op.Name = "Nalozi_LoadZag", CInt(r("SEZ_ID")) = CInt(ulaz("ZagID")), CInt(r("SEZ_VS")) = CInt(ulaz("VS"))) Then k.ImportRow(r)
+                    Next
+                    ' The list names the customer, the vehicle and the (first) servicer.
+                    If op.Name = "Nalozi_PopulateGrid_Zag" Then
+                        k.Columns.Add("KUPAC") : k.Columns.Add("AUTO") : k.Columns.Add("SERVISER")
+                        Dim svaVozila = lista()
+                        For Each r As DataRow In k.Rows
+                            r("KUPAC") = naziv(tablica("Partneri"), "P_SIFRA", r("SEZ_PARTNERID"), "P_NAZIV")
+                            r("SERVISER") = naziv(tablica("Partneri"), "P_SIFRA", r("SEZ_SERVISERID"), "P_NAZIV")
+                            Dim v = svaVozila.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("AUT_ID")) = Convert.ToString(r("SEZ_AUTOID")))
+                            If v IsNot Nothing Then r("AUTO") = String.Join(" ", {Convert.ToString(v("MODEL")), Convert.ToString(v("TREN_TABLICA"))}.Where(Function(x) x <> ""))
+                        Next
+                    End If
+                    pogled.Tables.Add(k)
                 Case Else
                     Return Nothing
             End Select

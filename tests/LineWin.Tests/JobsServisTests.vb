@@ -390,4 +390,102 @@ Public Class JobsServisTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Drives the modal dialog of type T that the call opens (radnja gets it, on a timer's tick); another modal window (a
+    ''' message, a picker) is closed by a second timer and counted. A failure inside radnja closes the dialog and is raised after.
+    ''' </summary>
+    Private Shared Function UDijalogu(Of T As Form)(ByVal poziv As Action, ByVal radnja As Action(Of T)) As Integer
+        Dim poruke = 0
+        Dim uradjeno = False
+        Dim greska As Exception = Nothing
+        Using tm As New Timer With {.Interval = 100}, ostali As New Timer With {.Interval = 100}
+            AddHandler ostali.Tick, Sub()
+                                        For Each p As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                            If p.Modal AndAlso Not TypeOf p Is T Then
+                                                p.Close()
+                                                poruke += 1
+                                                Exit Sub
+                                            End If
+                                        Next
+                                    End Sub
+            AddHandler tm.Tick, Sub()
+                                    If uradjeno Then Exit Sub
+                                    Dim d = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Modal)
+                                    If d Is Nothing Then Exit Sub
+                                    uradjeno = True
+                                    Try
+                                        radnja(d)
+                                    Catch ex As Exception
+                                        greska = ex
+                                        d.Close()
+                                    End Try
+                                End Sub
+            ostali.Start()
+            tm.Start()
+            poziv()
+            tm.Stop()
+            ostali.Stop()
+        End Using
+        If greska IsNot Nothing Then Throw New Exception("U dijalogu: " & greska.Message, greska)
+        Return poruke
+    End Function
+
+    ' Work orders of the vehicle service (SV page, large and small orders: one screen, MyVS 1 / 2): a vehicle with its
+    ' plate, owner K1 and driver saved through its screen; a header found by the plate (which brings the customer and
+    ' driver) is refused without its driver, then saved with it; each list shows only its own kind's order, naming the
+    ' customer and the vehicle, and the header's edit loads it back.
+    <Fact>
+    Public Sub SVNaloziSaveAnOrderOfEachKindForAVehicleFoundByItsPlate()
+        Using f = Glavna()
+            Dim v = Pokreni(Of SVVozila)(f, f.rpSERVISI, f.btnSV_Vozila)
+            Klik(v.btnNovi)
+            v.txtSasija.Text = "WVWZZZ1KZ"
+            v.txtBoja.Text = "Crna"
+            v.cboMarka.EditValue = 1
+            v.cboOblik.EditValue = 1
+            v.cboVrsta.EditValue = 1
+            CType(v.GCTablice.DataSource, DataTable).Rows.Add("SA-123-BC", Today)
+            CType(v.GCVlasnici.DataSource, DataTable).Rows.Add("K1", Today, "Kupac d.o.o.")
+            CType(v.GCVozaci.DataSource, DataTable).Rows.Add("Marko Maric", "", "", "", "")
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(v.btnPrintaj)))
+            v.Close()
+            Dim napusti = Sub(c As Control) GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+            For Each par In {Tuple.Create(f.btnSV_VelNalozi, 1S, "Mali servis"), Tuple.Create(f.btnSV_MalNalozi, 2S, "Zamjena guma")}
+                Dim n = Pokreni(Of SVNaloziForm)(f, f.rpSERVISI, par.Item1)
+                Assert.Equal(par.Item2, n.MyVS)
+                Assert.Equal(0, n.GVZag.RowCount)
+                Dim poruke = UDijalogu(Of SVNaloziZag)(Sub() Klik(n.btnNoviNalog),
+                                                      Sub(d)
+                                                          Assert.Equal("1/" & Today.Year, d.txtBroj.Text)
+                                                          d.txtVozilo.Text = "SA-123-BC"
+                                                          napusti(d.txtVozilo)
+                                                          Assert.Equal("K1", d.txtKupac.Text)
+                                                          Assert.Equal("Marko Maric", d.txtVozac.Text)
+                                                          d.txtServiser.Text = "S1"
+                                                          napusti(d.txtServiser)
+                                                          d.txtNapomena.Text = par.Item3
+                                                          d.txtVozac.Text = ""
+                                                          Klik(d.btnSnimi)
+                                                          d.txtVozac.Text = "Marko Maric"
+                                                          Klik(d.btnSnimi)
+                                                      End Sub)
+                Assert.Equal(1, poruke)
+                Assert.True(SacekajDok(Function() n.GVZag.RowCount = 1))
+                n.Close()
+            Next
+            For Each par In {Tuple.Create(f.btnSV_VelNalozi, "Mali servis"), Tuple.Create(f.btnSV_MalNalozi, "Zamjena guma")}
+                Dim n = Pokreni(Of SVNaloziForm)(f, f.rpSERVISI, par.Item1)
+                Dim nalog = Redovi(n.GVZag).Single()
+                Assert.Equal({"Kupac d.o.o.", "Volkswagen Golf Golf 8 SA-123-BC", "Serviser Marko"}, {CStr(nalog("KUPAC")), CStr(nalog("AUTO")), CStr(nalog("SERVISER"))})
+                UDijalogu(Of SVNaloziZag)(Sub() Klik(n.btnIzmijeniNalog),
+                                         Sub(d)
+                                             Assert.Equal(par.Item2, d.txtNapomena.Text)
+                                             Assert.Equal("K1", d.txtKupac.Text)
+                                             d.Close()
+                                         End Sub)
+                n.Close()
+            Next
+        End Using
+    End Sub
+
 End Class
