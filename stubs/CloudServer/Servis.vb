@@ -1,13 +1,15 @@
-' Stand-in cloud server: the real-estate contracts' Eurostat (price index) entries (RealEurostatForm). The contracts it
-' lists are the kept lease contracts (family Ugovori, as RealUgovoriForm saves them); a save keeps one entry (date,
+' Stand-in cloud server: the real-estate lease contracts of a property (Ugovori_PopulateGrid: those whose UG_OBJEKATID is
+' its id, in the columns RealUgovoriForm saves, also while none is kept) and their Eurostat (price index) entries
+' (RealEurostatForm). The contracts it lists are the kept lease contracts (family Ugovori); a save keeps one entry (date,
 ' amount, applied on save) for each contract of its list (NizID, else the focused one, ID) as a row of tblEurostat of
-' the family "Eurostat"; a contract's entries are those of its id. The construction norms' look-ups of a material or a
+' the family "Eurostat"; a contract's entries are those of its id (while none is saved, both lists are answered as any
+' other read). The construction norms' look-ups of a material or a
 ' machine (Norme_GetMat, Norme_GetMas) give its name as the material and machine lists keep it (families Materijal, Masine).
 ' The service's vehicles (SVVozila): a save (Vozila_Snimi) keeps the vehicle and its plates, engines, owners, drivers and
 ' history under its id (family "Vozila", each part a table with AUT_ID); the list gives each vehicle with its model, body
 ' and kind names and its latest plate, engine, owner and driver; a load gives its parts; the model, body and kind
 ' look-ups read what SVMarkeVozila, SVKaroserija and SVVrsteVozila keep. The work orders' headers (SVNaloziZag) are kept
-' as sent (family NaloziZag); their list (of a kind, VS) names customer, vehicle and servicer; a vehicle is found by id or
+' as sent (family Nalozi_Zag); their list (of a kind, VS) names customer, vehicle and servicer; a vehicle is found by id or
 ' plate with its latest owner, driver and last order; a new number counts the kind's orders of the year.
 Partial Public Class Store
 
@@ -22,10 +24,13 @@ Partial Public Class Store
             End SyncLock
         End If
         If op.Contract = "ICloudServisiVozila" AndAlso (op.Name.StartsWith("Vozila_") OrElse op.Name.StartsWith("Nalozi_")) Then Return Vozila(op, firma, ulaz)
-        If op.Contract <> "ICloudReal" OrElse Not {"Eurostat_PopulateUgovori", "Eurostat_PopulateEurostat", "EuroStat_Snimi"}.Contains(op.Name) Then Return Nothing
+        If op.Contract <> "ICloudReal" OrElse Not {"Ugovori_PopulateGrid", "Eurostat_PopulateUgovori", "Eurostat_PopulateEurostat", "EuroStat_Snimi"}.Contains(op.Name) Then Return Nothing
         SyncLock _lock
             Dim ds = Kept(firma, "Eurostat", True)
-            If Not ds.Tables.Contains("tblEurostat") Then
+            Dim ugovori = Kept(firma, "Ugovori", False)
+            If op.Name = "Eurostat_PopulateUgovori" AndAlso (ugovori Is Nothing OrElse ugovori.Tables.Count = 0 OrElse ugovori.Tables(0).Rows.Count = 0) Then Return Nothing
+            If op.Name = "Eurostat_PopulateEurostat" AndAlso Not ds.Tables.Contains("tblEurostat") Then Return Nothing
+            If op.Name = "EuroStat_Snimi" AndAlso Not ds.Tables.Contains("tblEurostat") Then
                 Dim nova = ds.Tables.Add("tblEurostat")
                 nova.Columns.Add("EU_ID", GetType(Integer)) : nova.Columns.Add("EU_UGOVORID", GetType(Integer)) : nova.Columns.Add("EU_DATUM", GetType(Date))
                 nova.Columns.Add("EU_IZNOS", GetType(Decimal)) : nova.Columns.Add("EU_PRIMJENI", GetType(Boolean))
@@ -33,16 +38,41 @@ Partial Public Class Store
             Dim t = ds.Tables("tblEurostat")
             Dim pogled As New DataSet("Eurostat")
             Select Case op.Name
+                Case "Ugovori_PopulateGrid"
+                    Dim k As DataTable
+                    If ugovori IsNot Nothing AndAlso ugovori.Tables.Count > 0 Then
+                        k = ugovori.Tables(0).Clone()
+                        For Each r As DataRow In ugovori.Tables(0).Rows
+                            If k.Columns.Contains("UG_OBJEKATID") AndAlso Convert.ToString(r("UG_OBJEKATID")) = Convert.ToString(ulaz("ObjekatID")) Then k.ImportRow(r)
+                        Next
+                    Else
+                        k = New DataTable("Ugovori")
+                        For Each c In {"UG_ID", "UG_VRSTADJELATNOSTIID", "UG_TIP"}
+                            k.Columns.Add(c, GetType(Integer))
+                        Next
+                        For Each c In {"UG_STATUSUGOVORAID", "UG_VRSTAFAKTURISANJAID"}
+                            k.Columns.Add(c, GetType(Short))
+                        Next
+                        For Each c In {"UG_DATUMUGOVORA", "UG_DATUMPREDAJE", "UG_DATUMPOCETKA", "UG_ZAVRSETKA", "UG_PREKIDA", "UG_DATUMGARANCIJE", "UG_DATUM_VRIJEME"}
+                            k.Columns.Add(c, GetType(Date))
+                        Next
+                        For Each c In {"UG_TOTALVRIJEDNOST", "UG_ANEXUGOVORA"}
+                            k.Columns.Add(c, GetType(Decimal))
+                        Next
+                        For Each c In {"UG_OBJEKATID", "UG_BROJUGOVORA", "UG_ZAKUPACID", "UG_NAPOMENA", "UG_NASLOV", "P_NAZIV", "UG_PUNOMOCENIK1", "UG_PUNOMOCENIK2", "UG_DOKAZ1", "UG_DOKAZ2", "UG_OZNAKA", "PoslovniOpis", "OstaleUsluge", "StatusOpis", "VD_NAZIV"}
+                            k.Columns.Add(c)
+                        Next
+                    End If
+                    pogled.Tables.Add(k)
                 Case "EuroStat_Snimi"
-                    Dim ugovori = Convert.ToString(ulaz("NizID")).Split(","c).Where(Function(s) s <> "").ToList()
-                    If ugovori.Count = 0 Then ugovori.Add(CStr(ulaz("ID")))
-                    For Each u In ugovori
+                    Dim izabrani = Convert.ToString(ulaz("NizID")).Split(","c).Where(Function(s) s <> "").ToList()
+                    If izabrani.Count = 0 Then izabrani.Add(CStr(ulaz("ID")))
+                    For Each u In izabrani
                         t.Rows.Add(NajveciId(ds) + 1, CInt(u), ulaz("Datum"), ulaz("Iznos"), ulaz("PrimjeniNaSave"))
                     Next
-                    Return New Dictionary(Of String, Object) From {{"", ugovori.Count}, {"sMessage", ""}}
+                    Return New Dictionary(Of String, Object) From {{"", izabrani.Count}, {"sMessage", ""}}
                 Case "Eurostat_PopulateUgovori"
-                    Dim u = Kept(firma, "Ugovori", False)
-                    pogled.Tables.Add(If(u IsNot Nothing AndAlso u.Tables.Count > 0, u.Tables(0).Copy(), New DataTable("tblUgovori")))
+                    pogled.Tables.Add(ugovori.Tables(0).Copy())
                 Case Else
                     Dim k = t.Clone()
                     For Each r In t.Select("EU_UGOVORID = " & CInt(ulaz("UgovoriID")))
@@ -186,15 +216,15 @@ Partial Public Class Store
                         izlaz("rfKupacNaziv") = naziv(tablica("Partneri"), "P_SIFRA", vozilo("TREN_VLASNIK"), "P_NAZIV")
                         izlaz("rfVozac") = Convert.ToString(vozilo("VOZAC"))
                         izlaz("rfServisna") = Convert.ToString(vozilo("AUT_SERVISNAKNJIZICA"))
-                        Dim nalozi = Kept(firma, "NaloziZag", False)
+                        Dim nalozi = Kept(firma, "Nalozi_Zag", False)
                         Dim zadnji = If(nalozi Is Nothing OrElse nalozi.Tables.Count = 0, Nothing, nalozi.Tables(0).Select("SEZ_AUTOID = " & CInt(vozilo("AUT_ID")), "SEZ_DATUM DESC").FirstOrDefault())
                         If zadnji IsNot Nothing Then izlaz("rfZadnjiServis") = zadnji("SEZ_DATUM") : izlaz("rfNeuradjeno") = Convert.ToString(zadnji("SEZ_NEZAVRSENO"))
                     End If
                     izlaz("") = If(op.Name = "Nalozi_GetVozilo", CObj(""), CObj(If(vozilo Is Nothing, 0, CInt(vozilo("AUT_ID")))))
                     Return izlaz
                 Case "Nalozi_SaveZag", "Nalozi_LoadZag", "Nalozi_PopulateGrid_Zag", "Nalozi_DajMiNoviBroj"
-                    ' The work orders' headers (SVNaloziZag): kept as sent (family NaloziZag), a new one under a new id.
-                    Dim nalozi = Kept(firma, "NaloziZag", True)
+                    ' The work orders' headers (SVNaloziZag): kept as sent (family Nalozi_Zag, which their list reads), a new one under a new id.
+                    Dim nalozi = Kept(firma, "Nalozi_Zag", True)
                     If op.Name = "Nalozi_SaveZag" Then
                         Dim poslan = CType(ulaz("DS"), DataSet).Tables(0)
                         If nalozi.Tables.Count = 0 Then nalozi.Tables.Add(poslan.Clone())
@@ -211,18 +241,21 @@ Partial Public Class Store
                     Dim zaglavlja = If(nalozi.Tables.Count = 0, New DataTable("NaloziZag"), nalozi.Tables(0))
                     If op.Name = "Nalozi_DajMiNoviBroj" Then
                         Dim godina = CInt(ulaz("Godina"))
-                        Dim broj = zaglavlja.Rows.Cast(Of DataRow)().Count(Function(r) CInt(r("SEZ_VS")) = CInt(ulaz("VS")) AndAlso CDate(r("SEZ_DATUM")).Year = godina) + 1
+                        Dim broj = zaglavlja.Rows.Cast(Of DataRow)().Count(Function(r) (Not zaglavlja.Columns.Contains("SEZ_VS") OrElse CInt(r("SEZ_VS")) = CInt(ulaz("VS"))) AndAlso CDate(r("SEZ_DATUM")).Year = godina) + 1
                         Return New Dictionary(Of String, Object) From {{"", broj & "/" & godina}}
                     End If
                     Dim k = zaglavlja.Clone()
                     For Each r As DataRow In zaglavlja.Rows
-                        If If(op.Name = "Nalozi_LoadZag", CInt(r("SEZ_ID")) = CInt(ulaz("ZagID")), CInt(r("SEZ_VS")) = CInt(ulaz("VS"))) Then k.ImportRow(r)
+                        If If(op.Name = "Nalozi_LoadZag", CInt(r("SEZ_ID")) = CInt(ulaz("ZagID")), Not k.Columns.Contains("SEZ_VS") OrElse CInt(r("SEZ_VS")) = CInt(ulaz("VS"))) Then k.ImportRow(r)
                     Next
                     ' The list names the customer, the vehicle and the (first) servicer.
                     If op.Name = "Nalozi_PopulateGrid_Zag" Then
-                        k.Columns.Add("KUPAC") : k.Columns.Add("AUTO") : k.Columns.Add("SERVISER")
+                        For Each c In {"KUPAC", "AUTO", "SERVISER"}
+                            If Not k.Columns.Contains(c) Then k.Columns.Add(c)
+                        Next
                         Dim svaVozila = lista()
                         For Each r As DataRow In k.Rows
+                            If Not IsDBNull(r("KUPAC")) OrElse Not k.Columns.Contains("SEZ_AUTOID") Then Continue For
                             r("KUPAC") = naziv(tablica("Partneri"), "P_SIFRA", r("SEZ_PARTNERID"), "P_NAZIV")
                             r("SERVISER") = naziv(tablica("Partneri"), "P_SIFRA", r("SEZ_SERVISERID"), "P_NAZIV")
                             Dim v = svaVozila.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("AUT_ID")) = Convert.ToString(r("SEZ_AUTOID")))

@@ -116,8 +116,6 @@ Partial Public Class Store
         If op.Name = "Vauceri_PopulateGridSta" Then ulaz("VZ_ID") = ulaz("ZagID")
         ' The construction offers' lines are read apart from their headers (Ponude_SnimiZag, Ponude_PopulateGirdZag: Ponude).
         If op.Name = "Ponude_PopulateGirdSta" Then porodica = "PonudeSta"
-        ' The real-estate contracts of a property: its id is their UG_OBJEKATID, not their key.
-        If op.Contract = "ICloudReal" AndAlso op.Name = "Ugovori_PopulateGrid" Then ulaz("UG_OBJEKATID") = ulaz("ObjekatID") : ulaz.Remove("ObjekatID")
         ' The volunteers' payroll headers and items (VOL_SnimiZag, VOL_SnimiSta ...) are kept apart (seed VOLZag, VOLSta);
         ' a header's items are those whose VZ_ID is its id (ZagID).
         If op.Name.StartsWith("VOL_") Then porodica = If(op.Name.EndsWith("Sta", StringComparison.OrdinalIgnoreCase), "VOLSta", "VOLZag")
