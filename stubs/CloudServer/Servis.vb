@@ -13,7 +13,7 @@
 ' plate with its latest owner, driver and last order; a new number counts the kind's orders of the year.
 Partial Public Class Store
 
-    ''' <summary>The answer of a Eurostat operation, or Nothing for any other operation.</summary>
+    ''' <summary>The answer of an operation this file computes (see above), or Nothing for any other operation.</summary>
     Private Function Servis(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
         If op.Contract = "ICloudBuild" AndAlso (op.Name = "Norme_GetMat" OrElse op.Name = "Norme_GetMas") Then
             Dim pre = If(op.Name = "Norme_GetMat", "MAT_", "MAS_")

@@ -158,9 +158,9 @@ Partial Public Class Store
         If pomocni IsNot Nothing Then Return pomocni
         Dim reversi = Revers(op, firma, ulaz)
         If reversi IsNot Nothing Then Return reversi
-        ' The real-estate contracts' Eurostat entries (Servis.vb).
-        Dim eurostat = Servis(op, firma, ulaz)
-        If eurostat IsNot Nothing Then Return eurostat
+        ' The service's vehicles and work orders, the norms' look-ups, the lease contracts and their Eurostat entries (Servis.vb).
+        Dim servisni = Servis(op, firma, ulaz)
+        If servisni IsNot Nothing Then Return servisni
         ' The ledger's lines (CloudGK): SnimiStavku keeps them and PopulateGrid reads the same family.
         If op.Contract = "ICloudGK" AndAlso {"SnimiStavku", "PopulateGrid"}.Contains(op.Name) Then porodica = "GKStavke"
         ' The answers below come from the kept lines; while none are kept, these operations are answered as any other.
