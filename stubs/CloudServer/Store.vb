@@ -22,7 +22,8 @@ Partial Public Class Store
     Private Shared ReadOnly IstaPorodica As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase) From {
         {"Artikal", "Artikli"}, {"GridNormativiZag", "ZagNormativi"}, {"GridNormativiSta", "StaNormativi"}, {"Cijena", "SkladCijene_Stream"}, {"StalnaSredstva", "Stalna"},
         {"VrstaNaloga", "VrsteNaloga"}, {"Drzava", "Drzave"}, {"NacinPlacanja", "NaciniPlacanja"}, {"ArtikliGrupe", "GrupeArtikala"},
-        {"Politike", "DownloadPolitike"}, {"Politike_New_DT", "DownloadPolitike"}, {"GrupuKarticu", "GrupeKartica"}}
+        {"Politike", "DownloadPolitike"}, {"Politike_New_DT", "DownloadPolitike"}, {"GrupuKarticu", "GrupeKartica"},
+        {"NormeMat", "NormeMaterijal"}, {"NormeMas", "NormeMasine"}}
 
     ' company -> family -> kept data
     Private ReadOnly _podaci As New Dictionary(Of String, Dictionary(Of String, DataSet))(StringComparer.OrdinalIgnoreCase)
@@ -113,6 +114,8 @@ Partial Public Class Store
         ' items are those whose VZ_ID is its header's id (ZagID).
         If op.Name.StartsWith("Vauceri_") Then porodica = If(op.Name.EndsWith("Sta") OrElse op.Name.EndsWith("Stavku"), "VauceriSta", "VauceriZag")
         If op.Name = "Vauceri_PopulateGridSta" Then ulaz("VZ_ID") = ulaz("ZagID")
+        ' The construction offers' lines are read apart from their headers (Ponude_SnimiZag, Ponude_PopulateGirdZag: Ponude).
+        If op.Name = "Ponude_PopulateGirdSta" Then porodica = "PonudeSta"
         ' The volunteers' payroll headers and items (VOL_SnimiZag, VOL_SnimiSta ...) are kept apart (seed VOLZag, VOLSta);
         ' a header's items are those whose VZ_ID is its id (ZagID).
         If op.Name.StartsWith("VOL_") Then porodica = If(op.Name.EndsWith("Sta", StringComparison.OrdinalIgnoreCase), "VOLSta", "VOLZag")
@@ -129,6 +132,8 @@ Partial Public Class Store
         If op.Contract = "ICloudBuild" AndAlso op.Name.StartsWith("Norme_PopulateGrid") Then
             porodica = If(op.Name.StartsWith("Norme_PopulateGridNorme"), "Norme", "Norme" & op.Name.Substring(18))
             If porodica = "Norme" Then ulaz("NOR_VRSTARADAID") = ulaz("currObjekat")
+            ' A norm's materials and machines: those of its id.
+            If porodica = "NormeMaterijal" OrElse porodica = "NormeMasine" Then ulaz("NOR_ID") = ulaz("currObjekat")
         End If
         Dim firma = ulaz.Where(Function(p) p.Key.IndexOf("firm", StringComparison.OrdinalIgnoreCase) >= 0 AndAlso TypeOf p.Value Is String).Select(Function(p) CStr(p.Value)).FirstOrDefault()
         If firma Is Nothing Then firma = ""
@@ -164,6 +169,9 @@ Partial Public Class Store
         If pomocni IsNot Nothing Then Return pomocni
         Dim reversi = Revers(op, firma, ulaz)
         If reversi IsNot Nothing Then Return reversi
+        ' The service's vehicles and work orders, the norms' look-ups, the lease contracts and their Eurostat entries (Servis.vb).
+        Dim servisni = Servis(op, firma, ulaz)
+        If servisni IsNot Nothing Then Return servisni
         ' The ledger's lines (CloudGK): SnimiStavku keeps them and PopulateGrid reads the same family.
         If op.Contract = "ICloudGK" AndAlso {"SnimiStavku", "PopulateGrid"}.Contains(op.Name) Then porodica = "GKStavke"
         ' The answers below come from the kept lines; while none are kept, these operations are answered as any other.

@@ -1,0 +1,273 @@
+' Stand-in cloud server: the real-estate lease contracts of a property (Ugovori_PopulateGrid: those whose UG_OBJEKATID is
+' its id, in the columns RealUgovoriForm saves, also while none is kept) and their Eurostat (price index) entries
+' (RealEurostatForm). The contracts it lists are the kept lease contracts (family Ugovori); a save keeps one entry (date,
+' amount, applied on save) for each contract of its list (NizID, else the focused one, ID) as a row of tblEurostat of
+' the family "Eurostat"; a contract's entries are those of its id (while none is saved, both lists are answered as any
+' other read). The construction norms' look-ups of a material or a
+' machine (Norme_GetMat, Norme_GetMas) give its name as the material and machine lists keep it (families Materijal, Masine).
+' The service's vehicles (SVVozila): a save (Vozila_Snimi) keeps the vehicle and its plates, engines, owners, drivers and
+' history under its id (family "Vozila", each part a table with AUT_ID); the list gives each vehicle with its model, body
+' and kind names and its latest plate, engine, owner and driver; a load gives its parts; the model, body and kind
+' look-ups read what SVMarkeVozila, SVKaroserija and SVVrsteVozila keep. The work orders' headers (SVNaloziZag) are kept
+' as sent (family Nalozi_Zag); their list (of a kind, VS) names customer, vehicle and servicer; a vehicle is found by id or
+' plate with its latest owner, driver and last order; a new number counts the kind's orders of the year.
+Partial Public Class Store
+
+    ''' <summary>The answer of an operation this file computes (see above), or Nothing for any other operation.</summary>
+    Private Function Servis(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        If op.Contract = "ICloudBuild" AndAlso (op.Name = "Norme_GetMat" OrElse op.Name = "Norme_GetMas") Then
+            Dim pre = If(op.Name = "Norme_GetMat", "MAT_", "MAS_")
+            SyncLock _lock
+                Dim lista = Kept(firma, If(pre = "MAT_", "Materijal", "Masine"), False)
+                Dim red = If(lista Is Nothing OrElse lista.Tables.Count = 0, Nothing, lista.Tables(0).Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) Convert.ToString(r(pre & "ID")) = Convert.ToString(ulaz("Sifra"))))
+                Return New Dictionary(Of String, Object) From {{"", If(red Is Nothing, "", Convert.ToString(red(pre & "NAZIV")))}, {"sMessage", ""}}
+            End SyncLock
+        End If
+        If op.Contract = "ICloudServisiVozila" AndAlso (op.Name.StartsWith("Vozila_") OrElse op.Name.StartsWith("Nalozi_")) Then Return Vozila(op, firma, ulaz)
+        If op.Contract <> "ICloudReal" OrElse Not {"Ugovori_PopulateGrid", "Eurostat_PopulateUgovori", "Eurostat_PopulateEurostat", "EuroStat_Snimi"}.Contains(op.Name) Then Return Nothing
+        SyncLock _lock
+            Dim ds = Kept(firma, "Eurostat", True)
+            Dim ugovori = Kept(firma, "Ugovori", False)
+            If op.Name = "Eurostat_PopulateUgovori" AndAlso (ugovori Is Nothing OrElse ugovori.Tables.Count = 0 OrElse ugovori.Tables(0).Rows.Count = 0) Then Return Nothing
+            If op.Name = "Eurostat_PopulateEurostat" AndAlso Not ds.Tables.Contains("tblEurostat") Then Return Nothing
+            If op.Name = "EuroStat_Snimi" AndAlso Not ds.Tables.Contains("tblEurostat") Then
+                Dim nova = ds.Tables.Add("tblEurostat")
+                nova.Columns.Add("EU_ID", GetType(Integer)) : nova.Columns.Add("EU_UGOVORID", GetType(Integer)) : nova.Columns.Add("EU_DATUM", GetType(Date))
+                nova.Columns.Add("EU_IZNOS", GetType(Decimal)) : nova.Columns.Add("EU_PRIMJENI", GetType(Boolean))
+            End If
+            Dim t = ds.Tables("tblEurostat")
+            Dim pogled As New DataSet("Eurostat")
+            Select Case op.Name
+                Case "Ugovori_PopulateGrid"
+                    Dim k As DataTable
+                    If ugovori IsNot Nothing AndAlso ugovori.Tables.Count > 0 Then
+                        k = ugovori.Tables(0).Clone()
+                        For Each r As DataRow In ugovori.Tables(0).Rows
+                            If k.Columns.Contains("UG_OBJEKATID") AndAlso Convert.ToString(r("UG_OBJEKATID")) = Convert.ToString(ulaz("ObjekatID")) Then k.ImportRow(r)
+                        Next
+                    Else
+                        k = New DataTable("Ugovori")
+                        For Each c In {"UG_ID", "UG_VRSTADJELATNOSTIID", "UG_TIP"}
+                            k.Columns.Add(c, GetType(Integer))
+                        Next
+                        For Each c In {"UG_STATUSUGOVORAID", "UG_VRSTAFAKTURISANJAID"}
+                            k.Columns.Add(c, GetType(Short))
+                        Next
+                        For Each c In {"UG_DATUMUGOVORA", "UG_DATUMPREDAJE", "UG_DATUMPOCETKA", "UG_ZAVRSETKA", "UG_PREKIDA", "UG_DATUMGARANCIJE", "UG_DATUM_VRIJEME"}
+                            k.Columns.Add(c, GetType(Date))
+                        Next
+                        For Each c In {"UG_TOTALVRIJEDNOST", "UG_ANEXUGOVORA"}
+                            k.Columns.Add(c, GetType(Decimal))
+                        Next
+                        For Each c In {"UG_OBJEKATID", "UG_BROJUGOVORA", "UG_ZAKUPACID", "UG_NAPOMENA", "UG_NASLOV", "P_NAZIV", "UG_PUNOMOCENIK1", "UG_PUNOMOCENIK2", "UG_DOKAZ1", "UG_DOKAZ2", "UG_OZNAKA", "PoslovniOpis", "OstaleUsluge", "StatusOpis", "VD_NAZIV"}
+                            k.Columns.Add(c)
+                        Next
+                    End If
+                    pogled.Tables.Add(k)
+                Case "EuroStat_Snimi"
+                    Dim izabrani = Convert.ToString(ulaz("NizID")).Split(","c).Where(Function(s) s <> "").ToList()
+                    If izabrani.Count = 0 Then izabrani.Add(CStr(ulaz("ID")))
+                    For Each u In izabrani
+                        t.Rows.Add(NajveciId(ds) + 1, CInt(u), ulaz("Datum"), ulaz("Iznos"), ulaz("PrimjeniNaSave"))
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", izabrani.Count}, {"sMessage", ""}}
+                Case "Eurostat_PopulateUgovori"
+                    pogled.Tables.Add(ugovori.Tables(0).Copy())
+                Case Else
+                    Dim k = t.Clone()
+                    For Each r In t.Select("EU_UGOVORID = " & CInt(ulaz("UgovoriID")))
+                        k.ImportRow(r)
+                    Next
+                    pogled.Tables.Add(k)
+            End Select
+            Dim izlaz As New Dictionary(Of String, Object)
+            If op.ReturnType IsNot Nothing Then izlaz("") = Napravi(op.ReturnType, "Result", pogled, VrstaOperacije.Citanje, Nothing)
+            For Each p In op.Params.Where(Function(x) x.IsByRef)
+                izlaz(p.Name) = Napravi(p.Type, p.Name, pogled, VrstaOperacije.Citanje, Nothing, ulaz(p.Name))
+            Next
+            Return izlaz
+        End SyncLock
+    End Function
+
+    Private Shared ReadOnly DijeloviVozila As String() = {"Vozila", "Tablice", "Motor", "Vlasnici", "Vozaci", "Historija"}
+
+    ''' <summary>The answer of a vehicle operation (Vozila_*), or Nothing for one not written here.</summary>
+    Private Function Vozila(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        Dim tablica = Function(porodica As String) As DataTable
+                          Dim k = Kept(firma, porodica, False)
+                          Return If(k Is Nothing OrElse k.Tables.Count = 0, New DataTable(porodica), k.Tables(0))
+                      End Function
+        Dim naziv = Function(t As DataTable, kljuc As String, id As Object, polje As String) As String
+                        If Not t.Columns.Contains(kljuc) Then Return ""
+                        Dim r = t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x(kljuc)) = Convert.ToString(id))
+                        Return If(r Is Nothing, "", Convert.ToString(r(polje)))
+                    End Function
+        ' A make's model as the vehicle screen names it: make, type and model.
+        Dim modeli = Function() As DataTable
+                         Dim tipovi = tablica("TipVozila"), marke = tablica("MarkeVozila")
+                         Dim t As New DataTable("Marka")
+                         t.Columns.Add("MO_ID", GetType(Integer)) : t.Columns.Add("PraviNaziv")
+                         For Each m As DataRow In tablica("ModelVozila").Rows
+                             Dim tip = If(tipovi.Columns.Contains("TV_ID"), tipovi.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("TV_ID")) = Convert.ToString(m("MO_TIPID"))), Nothing)
+                             Dim marka = If(tip Is Nothing, "", naziv(marke, "MV_ID", tip("TV_MARKAID"), "MV_NAZIV"))
+                             t.Rows.Add(m("MO_ID"), String.Join(" ", {marka, If(tip Is Nothing, "", Convert.ToString(tip("TV_NAZIV"))), Convert.ToString(m("MO_NAZIV"))}.Where(Function(x) x <> "")))
+                         Next
+                         Return t
+                     End Function
+        SyncLock _lock
+            Dim ds = Kept(firma, "Vozila", True)
+            Dim pogled As New DataSet("DS")
+            ' The vehicles as their list shows them: with their model, body and kind names and their latest plate, engine, owner, driver.
+            Dim lista = Function() As DataTable
+                            Dim t = If(ds.Tables.Contains("Vozila"), ds.Tables("Vozila").Copy(), New DataTable("Vozila"))
+                            If Not t.Columns.Contains("AUT_ID") Then t.Columns.Add("AUT_ID", GetType(Integer))
+                            ' The vehicle's columns the screen writes into its list, also while none is kept.
+                            For Each k In {"AUT_MODELID", "AUT_OBLIKID", "AUT_VRSTAID", "AUT_GODINAPROIZVODNJE", "AUT_KUBIKAZA", "AUT_SNAGA"}
+                                If Not t.Columns.Contains(k) Then t.Columns.Add(k, GetType(Integer))
+                            Next
+                            For Each k In {"AUT_SASIJA", "AUT_KOMENTAR", "AUT_MJESTAZASJEDENJE", "AUT_BOJA", "AUT_SERVISNAKNJIZICA"}
+                                If Not t.Columns.Contains(k) Then t.Columns.Add(k)
+                            Next
+                            For Each k In {"MODEL", "OBLIK", "VRSTA", "TREN_TABLICA", "TREN_MOTOR", "TREN_VLASNIK", "VOZAC"}
+                                t.Columns.Add(k)
+                            Next
+                            ' The latest of a part: the vehicle's row of the latest date (without a date, the last entered).
+                            Dim zadnji = Function(dio As String, id As Object, polje As String, datum As String) As String
+                                             If Not ds.Tables.Contains(dio) Then Return ""
+                                             Dim redovi = ds.Tables(dio).Select("AUT_ID = " & CInt(id))
+                                             If redovi.Length = 0 Then Return ""
+                                             Dim r = If(datum Is Nothing, redovi.Last(), redovi.OrderBy(Function(x) If(IsDBNull(x(datum)), Date.MinValue, CDate(x(datum)))).Last())
+                                             Return Convert.ToString(r(polje))
+                                         End Function
+                            Dim marke = modeli()
+                            For Each r As DataRow In t.Rows
+                                r("MODEL") = naziv(marke, "MO_ID", r("AUT_MODELID"), "PraviNaziv")
+                                r("OBLIK") = naziv(tablica("Karoserija"), "OB_ID", r("AUT_OBLIKID"), "OB_NAZIV")
+                                r("VRSTA") = naziv(tablica("VrsteVozila"), "VV_ID", r("AUT_VRSTAID"), "VV_NAZIV")
+                                r("TREN_TABLICA") = zadnji("Tablice", r("AUT_ID"), "TA_BROJTABLICE", "TA_DATUM")
+                                r("TREN_MOTOR") = zadnji("Motor", r("AUT_ID"), "MOT_BROJMOTORA", "MOT_DATUMUGRADNJE")
+                                r("TREN_VLASNIK") = zadnji("Vlasnici", r("AUT_ID"), "VL_PARTNERID", "VL_DATUM")
+                                r("VOZAC") = zadnji("Vozaci", r("AUT_ID"), "VO_IME", Nothing)
+                            Next
+                            Return t
+                        End Function
+            Select Case op.Name
+                Case "Vozila_Snimi"
+                    Dim poslano = CType(ulaz("DS"), DataSet)
+                    Dim id = CInt(ulaz("ID_MinusJedanNovi"))
+                    If id <= 0 Then id = If(ds.Tables.Contains("Vozila"), ds.Tables("Vozila").Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("AUT_ID"))).DefaultIfEmpty(0).Max(), 0) + 1
+                    For i = 0 To Math.Min(poslano.Tables.Count, DijeloviVozila.Length) - 1
+                        Dim dio = poslano.Tables(i)
+                        If Not ds.Tables.Contains(DijeloviVozila(i)) Then
+                            Dim nova = dio.Clone()
+                            nova.TableName = DijeloviVozila(i)
+                            If Not nova.Columns.Contains("AUT_ID") Then nova.Columns.Add("AUT_ID", GetType(Integer))
+                            ds.Tables.Add(nova)
+                        End If
+                        Dim t = ds.Tables(DijeloviVozila(i))
+                        For Each r In t.Select("AUT_ID = " & id)
+                            t.Rows.Remove(r)
+                        Next
+                        For Each r As DataRow In dio.Rows
+                            Dim n = t.NewRow()
+                            For Each c As DataColumn In dio.Columns
+                                If t.Columns.Contains(c.ColumnName) Then n(c.ColumnName) = r(c)
+                            Next
+                            n("AUT_ID") = id
+                            t.Rows.Add(n)
+                        Next
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", id}, {"sMessage", ""}}
+                Case "Vozila_Load"
+                    ' The vehicle and its parts, the history twice (the screen shows it on two pages).
+                    For Each ime In DijeloviVozila.Concat({"Historija"})
+                        Dim t = If(ds.Tables.Contains(ime), ds.Tables(ime), New DataTable(ime))
+                        Dim k = t.Clone()
+                        If t.Columns.Contains("AUT_ID") Then
+                            For Each r In t.Select("AUT_ID = " & CInt(ulaz("ID")))
+                                k.ImportRow(r)
+                            Next
+                        End If
+                        k.TableName = ime & pogled.Tables.Count
+                        pogled.Tables.Add(k)
+                    Next
+                Case "Vozila_PopulateMarka"
+                    pogled.Tables.Add(modeli())
+                Case "Vozila_PopulateOblik", "Vozila_PopulateVrsta"
+                    pogled.Tables.Add(tablica(If(op.Name = "Vozila_PopulateOblik", "Karoserija", "VrsteVozila")).Copy())
+                Case "Vozila_PopulateGrid"
+                    Dim t = lista()
+                    pogled.Tables.Add(t)
+                    Return New Dictionary(Of String, Object) From {{"", Zip.Spakuj(pogled)}}
+                Case "Nalozi_GetVozilo", "Nalozi_GetVoziloByTablica"
+                    ' A vehicle by id or by one of its plates: its description (model and latest plate), latest owner (the
+                    ' customer) and driver, service book, the date of its latest order and what that order left undone.
+                    Dim vozilo As DataRow = Nothing
+                    If op.Name = "Nalozi_GetVozilo" Then
+                        vozilo = lista().Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) CInt(r("AUT_ID")) = CInt(ulaz("AutoID")))
+                    ElseIf ds.Tables.Contains("Tablice") Then
+                        Dim tablica1 = ds.Tables("Tablice").Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) String.Equals(Convert.ToString(r("TA_BROJTABLICE")), Convert.ToString(ulaz("Tablica")), StringComparison.OrdinalIgnoreCase))
+                        If tablica1 IsNot Nothing Then vozilo = lista().Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) CInt(r("AUT_ID")) = CInt(tablica1("AUT_ID")))
+                    End If
+                    Dim izlaz As New Dictionary(Of String, Object) From {{"rfVoziloOpis", ""}, {"rfKupacSifra", ""}, {"rfKupacNaziv", ""}, {"rfVozac", ""}, {"rfServisna", ""}, {"rfZadnjiServis", Date.MinValue}, {"rfNeuradjeno", ""}}
+                    If vozilo IsNot Nothing Then
+                        izlaz("rfVoziloOpis") = String.Join(" ", {Convert.ToString(vozilo("MODEL")), Convert.ToString(vozilo("TREN_TABLICA"))}.Where(Function(x) x <> ""))
+                        izlaz("rfKupacSifra") = Convert.ToString(vozilo("TREN_VLASNIK"))
+                        izlaz("rfKupacNaziv") = naziv(tablica("Partneri"), "P_SIFRA", vozilo("TREN_VLASNIK"), "P_NAZIV")
+                        izlaz("rfVozac") = Convert.ToString(vozilo("VOZAC"))
+                        izlaz("rfServisna") = Convert.ToString(vozilo("AUT_SERVISNAKNJIZICA"))
+                        Dim nalozi = Kept(firma, "Nalozi_Zag", False)
+                        Dim zadnji = If(nalozi Is Nothing OrElse nalozi.Tables.Count = 0, Nothing, nalozi.Tables(0).Select("SEZ_AUTOID = " & CInt(vozilo("AUT_ID")), "SEZ_DATUM DESC").FirstOrDefault())
+                        If zadnji IsNot Nothing Then izlaz("rfZadnjiServis") = zadnji("SEZ_DATUM") : izlaz("rfNeuradjeno") = Convert.ToString(zadnji("SEZ_NEZAVRSENO"))
+                    End If
+                    izlaz("") = If(op.Name = "Nalozi_GetVozilo", CObj(""), CObj(If(vozilo Is Nothing, 0, CInt(vozilo("AUT_ID")))))
+                    Return izlaz
+                Case "Nalozi_SaveZag", "Nalozi_LoadZag", "Nalozi_PopulateGrid_Zag", "Nalozi_DajMiNoviBroj"
+                    ' The work orders' headers (SVNaloziZag): kept as sent (family Nalozi_Zag, which their list reads), a new one under a new id.
+                    Dim nalozi = Kept(firma, "Nalozi_Zag", True)
+                    If op.Name = "Nalozi_SaveZag" Then
+                        Dim poslan = CType(ulaz("DS"), DataSet).Tables(0)
+                        If nalozi.Tables.Count = 0 Then nalozi.Tables.Add(poslan.Clone())
+                        Dim z = nalozi.Tables(0)
+                        Dim id = CInt(ulaz("ZagID"))
+                        If id <= 0 Then id = z.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("SEZ_ID"))).DefaultIfEmpty(0).Max() + 1
+                        For Each r In z.Select("SEZ_ID = " & id)
+                            z.Rows.Remove(r)
+                        Next
+                        z.ImportRow(poslan.Rows(0))
+                        z.Rows(z.Rows.Count - 1)("SEZ_ID") = id
+                        Return New Dictionary(Of String, Object) From {{"", id}}
+                    End If
+                    Dim zaglavlja = If(nalozi.Tables.Count = 0, New DataTable("NaloziZag"), nalozi.Tables(0))
+                    If op.Name = "Nalozi_DajMiNoviBroj" Then
+                        Dim godina = CInt(ulaz("Godina"))
+                        Dim broj = zaglavlja.Rows.Cast(Of DataRow)().Count(Function(r) (Not zaglavlja.Columns.Contains("SEZ_VS") OrElse CInt(r("SEZ_VS")) = CInt(ulaz("VS"))) AndAlso CDate(r("SEZ_DATUM")).Year = godina) + 1
+                        Return New Dictionary(Of String, Object) From {{"", broj & "/" & godina}}
+                    End If
+                    Dim k = zaglavlja.Clone()
+                    For Each r As DataRow In zaglavlja.Rows
+                        If If(op.Name = "Nalozi_LoadZag", CInt(r("SEZ_ID")) = CInt(ulaz("ZagID")), Not k.Columns.Contains("SEZ_VS") OrElse CInt(r("SEZ_VS")) = CInt(ulaz("VS"))) Then k.ImportRow(r)
+                    Next
+                    ' The list names the customer, the vehicle and the (first) servicer.
+                    If op.Name = "Nalozi_PopulateGrid_Zag" Then
+                        For Each c In {"KUPAC", "AUTO", "SERVISER"}
+                            If Not k.Columns.Contains(c) Then k.Columns.Add(c)
+                        Next
+                        Dim svaVozila = lista()
+                        For Each r As DataRow In k.Rows
+                            If Not IsDBNull(r("KUPAC")) OrElse Not k.Columns.Contains("SEZ_AUTOID") Then Continue For
+                            r("KUPAC") = naziv(tablica("Partneri"), "P_SIFRA", r("SEZ_PARTNERID"), "P_NAZIV")
+                            r("SERVISER") = naziv(tablica("Partneri"), "P_SIFRA", r("SEZ_SERVISERID"), "P_NAZIV")
+                            Dim v = svaVozila.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("AUT_ID")) = Convert.ToString(r("SEZ_AUTOID")))
+                            If v IsNot Nothing Then r("AUTO") = String.Join(" ", {Convert.ToString(v("MODEL")), Convert.ToString(v("TREN_TABLICA"))}.Where(Function(x) x <> ""))
+                        Next
+                    End If
+                    pogled.Tables.Add(k)
+                Case Else
+                    Return Nothing
+            End Select
+            Return New Dictionary(Of String, Object) From {{"", Napravi(op.ReturnType, "Result", pogled, VrstaOperacije.Citanje, Nothing)}}
+        End SyncLock
+    End Function
+
+End Class
