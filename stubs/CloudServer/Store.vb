@@ -142,6 +142,9 @@ Partial Public Class Store
             Dim ss = SSDnevnik(op, firma, ulaz)
             If ss IsNot Nothing Then Return ss
         End If
+        ' The posting of invoices into the ledger, the VAT books and the VAT return (Knjizenje.vb).
+        Dim knjizeno = Knjizenje(op, firma, ulaz)
+        If knjizeno IsNot Nothing Then Return knjizeno
         ' The goods inquiries, worked out from the goods documents that Roba.vb keeps (Kartice.vb).
         Dim upit = RobniUpiti(op, firma, ulaz)
         If upit IsNot Nothing Then Return upit

@@ -1,0 +1,222 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports LineWin
+
+' The posting of documents into the general ledger and the VAT books as the program runs it: a saved invoice is
+' posted from its screen's Knjizi through the posting dialog (order type, number, date), the stand-in cloud server
+' (stubs/CloudServer/Knjizenje.vb) makes the order's lines from the kept invoice, and the ledger's inquiries, the
+' VAT book and the VAT return read them back.
+Public Class JobsKnjizenjeTests
+    Implements IDisposable
+
+    Private ReadOnly server As CloudServer.Server
+
+    Public Sub New()
+        Prijavi()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, Podaci(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        server.Stop()
+    End Sub
+
+    ' What the invoices start from (as JobsFUTests): warehouse 1, the buyer K1, the buyers', income and output VAT
+    ' accounts, two services with their income account, the tariff, the order type 10 and the company's record with its
+    ' buyers' and output VAT accounts (the posting's settings), written as the server's seed (rows only).
+    Private Shared Function Podaci() As String
+        Dim folder = Path.Combine(Path.GetTempPath(), "JobsKnjizenje_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Dim pisi = Sub(porodica As String, tabela As String, kolone As String(), redovi As Object()())
+                       Dim ds As New DataSet(Path.GetFileName(porodica))
+                       Dim t = ds.Tables.Add(tabela)
+                       For Each k In kolone
+                           t.Columns.Add(k)
+                       Next
+                       For Each r In redovi
+                           t.Rows.Add(r)
+                       Next
+                       ds.WriteXml(Path.Combine(folder, porodica & ".xml"), XmlWriteMode.IgnoreSchema)
+                   End Sub
+        pisi("Partneri", "tblPartneri", {"P_SIFRA", "P_NAZIV", "P_TIP", "P_JIB", "P_Aktivno"}, {New Object() {"K1", "Kupac d.o.o.", "254", "4200000000001", 1}})
+        pisi("Konta", "tblKonta", {"K_KONTO", "K_OPISKONTA", "K_TIPKONTA", "K_Aktivno"},
+             {New Object() {"2110", "Kupci u zemlji", "152", 1}, New Object() {"6110", "Prihodi od usluga", Nothing, 1}, New Object() {"4700", "Obaveze za izlazni PDV", Nothing, 1}})
+        pisi("ObrJed", "tblObrJed", {"OJ_ID", "OJ_NAZIV", "OJ_Aktivno"}, {New Object() {"1", "Centrala", 1}})
+        pisi("Tarife", "tblTarife", {"TAR_BROJ", "TAR_NAZIV", "TAR_POSTO", "TAR_Aktivno"}, {New Object() {"E", "PDV 17%", "17", 1}})
+        pisi("Sklad", "tblSklad", {"SKL_ID", "SKL_NAZIV", "SKL_VRSTA_SKLADISTA", "SKL_AKTIVNO"}, {New Object() {1, "Usluge", 1, 1}})
+        pisi("GrupeArtikala", "tblArtGrupe", {"AGP_ID", "AGP_NAZIV"}, {New Object() {"1", "Usluge"}})
+        pisi("Artikli", "tblArtikli", {"ART_SIFRA", "ART_NAZIV", "ART_JM", "ART_GRUPA", "ART_TARIFA", "ART_MASA", "ART_MASABRUTO", "ART_USLUGEPRIHOD"},
+             {New Object() {"U1", "Servis racunara", "h", "1", "E", "50", "58.5", "6110"}, New Object() {"U2", "Odrzavanje mreze", "h", "1", "E", "30", "35.1", "6110"}})
+        pisi("VrsteNaloga", "tblVrsteNaloga", {"VN", "VN_NAZIV", "VN_Aktivno"}, {New Object() {"10", "Izlazne fakture", 1}})
+        Directory.CreateDirectory(Path.Combine(folder, DemoFirma))
+        pisi(Path.Combine(DemoFirma, "MojaFirma"), "MojaFirma", {"FirmaIme", "DomVal", "KontoKupacBHPravno", "KontoIzlazniPDV"}, {New Object() {"Demo d.o.o.", "KM", "2110", "4700"}})
+        Return folder
+    End Function
+
+    ''' <summary>Opens the screen from its ribbon item and runs its Load, which a shown main window's MDI child gets (the test's main window stays hidden).</summary>
+    Private Shared Function Pokreni(Of T As Form)(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As T
+        Dim s = Otvori(Of T)(f, strana, komanda)
+        GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(s, New Object() {EventArgs.Empty})
+        Return s
+    End Function
+
+    Private Shared Sub NapustiPolje(ByVal c As Control)
+        GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
+    Private Shared Sub Unesi(ByVal polje As Control, ByVal tekst As String)
+        polje.Text = tekst
+        Dim e As New System.ComponentModel.CancelEventArgs()
+        GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(polje, New Object() {e})
+        If Not e.Cancel Then GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(polje, New Object() {EventArgs.Empty})
+    End Sub
+
+    Private Shared Sub Sifre()
+        classPartneri.QueuePartneri(1) : classKonta.QueueKonta(1) : classObrJed.QueueObrJed(1) : classVrsteNaloga.QueueVrsteNaloga(1)
+        classTarife.QueueTarife(1) : classArtikliKategorije.QueueGrupeArtikala(1) : classArtikal.QueueArtikli(1)
+        classSklad.QueueSklad(1) : OsvjeziMojaFirma(gFirmaGUID)
+    End Sub
+
+    ''' <summary>
+    ''' Runs the call; the posting dialog (T) it opens gets Knjizi clicked once as it stands (no order number: the warning
+    ''' it shows is closed), then as popuni fills it; gives how many warnings were closed. A dialog still open after
+    ''' that (a refused posting) is closed.
+    ''' </summary>
+    Private Shared Function Proknjizi(Of T As Form)(ByVal poziv As Action, ByVal popuni As Action(Of T), ByVal knjizi As Func(Of T, Control)) As Integer
+        Dim poruke = 0, korak = 0
+        Using tm As New Timer With {.Interval = 100}
+            AddHandler tm.Tick, Sub()
+                                    Dim m = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal)
+                                    If m Is Nothing Then Exit Sub
+                                    If Not TypeOf m Is T Then
+                                        poruke += 1
+                                        m.Close()
+                                        Exit Sub
+                                    End If
+                                    korak += 1
+                                    If korak > 2 Then m.Close() : Exit Sub
+                                    If korak = 2 Then popuni(CType(m, T))
+                                    ' The click runs from the dialog's own message loop, so that the tick can close the warning it shows.
+                                    m.BeginInvoke(New MethodInvoker(Sub() Klik(knjizi(CType(m, T)))))
+                                End Sub
+            tm.Start()
+            poziv()
+            tm.Stop()
+        End Using
+        Return poruke
+    End Function
+
+    ''' <summary>A service invoice of K1 (U1 2 h, U2 3 h: net 190, VAT 32.30) saved on its screen, then posted from it on order 10-1; gives the invoice's id.</summary>
+    Private Shared Function ProknjizenaFaktura(ByVal f As MainForm) As Integer
+        Dim s = Pokreni(Of FUFaktureForm)(f, f.rpFU, f.btnFaktureUsluga)
+        Try
+            Klik(s.btnNovoZaglavlje)
+            s.txtBroj.Text = "F-1"
+            s.txtKontoPar.Text = "2110" : NapustiPolje(s.txtKontoPar)
+            s.txtKupac.Text = "K1" : NapustiPolje(s.txtKupac)
+            s.txtObrJed.Text = "1" : NapustiPolje(s.txtObrJed)
+            Klik(s.btnSnimiZag)
+            Assert.True(SacekajDok(Function() CInt(s.GVZag.GetFocusedRowCellValue(s.colID)) > 0))
+            For Each stavka In {({"U1", "2"}), ({"U2", "3"})}
+                Klik(s.btnNovaStavka)
+                Unesi(s.txtSifra, stavka(0))
+                s.ceKolicina.EditValue = CDec(stavka(1))
+                NapustiPolje(s.ceKolicina)
+                Klik(s.btnSnimiSta)
+            Next
+            Dim id = CInt(s.GVZag.GetFocusedRowCellValue(s.colID))
+            Assert.True(SacekajDok(Function() classRMSta.PopulateGridStaFakt(id).Rows.Count = 2))
+            ' The saved invoice as the list shows it on the next opening, its lines read: now it can be posted.
+            s.Close()
+            s = Pokreni(Of FUFaktureForm)(f, f.rpFU, f.btnFaktureUsluga)
+            Assert.True(SacekajDok(Function() s.btnKnjizi.Enabled))
+            Dim poruke = Proknjizi(Of KnjizenjeGKForm)(Sub() Klik(s.btnKnjizi),
+                                                      Sub(d)
+                                                          d.lueVN.EditValue = "10"
+                                                          d.txtNalog.Text = "1"
+                                                      End Sub, Function(d) d.btnKnjizi)
+            Assert.Equal(1, poruke)
+            Return id
+        Finally
+            s.Close()
+        End Try
+    End Function
+
+    ''' <summary>A balance row as "account:debit/credit" of the period.</summary>
+    Private Shared Function Stanja(ByVal t As DataTable) As IEnumerable(Of String)
+        Dim n = Function(r As DataRow, k As String) CDec(r(k)).ToString("0.00", Globalization.CultureInfo.InvariantCulture)
+        Return t.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("KONTO")) & ":" & n(r, "D2") & "/" & n(r, "P2")).OrderBy(Function(x) x)
+    End Function
+
+    ' A service invoice posted from its screen (Knjizi): once without the order's number (warned, nothing posted),
+    ' then on order 10-1. The trial balance of the year shows the order the server made from the invoice: the buyer's
+    ' account with the gross, the services' income account with the net and the output VAT account with the tax.
+    <Fact>
+    Public Sub PostedServiceInvoiceShowsAsAnOrderInTheTrialBalance()
+        Sifre()
+        Using f As New MainForm
+            Dim h = f.Handle
+            ProknjizenaFaktura(f)
+            ' The order is listed among the ledger's orders.
+            Assert.Contains("10-1-" & Now.Year, classGKDnevni.PopulateTreeListView(0, 0, CShort(Now.Year)).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("LokalniID"))))
+            Dim b = Pokreni(Of GKBrutoBilansForm)(f, f.rpGK, f.GKBrutoBilans)
+            Try
+                b.deOdDatum.EditValue = New Date(Now.Year, 1, 1)
+                b.deDoDatum.EditValue = New Date(Now.Year, 12, 31)
+                Using r = CType(b.NapraviIzvjestaj(), GKBrutoBilans)
+                    Assert.Equal({"2110:222.30/0.00", "4700:0.00/32.30", "6110:0.00/190.00"}, Stanja(r.RmIzvjestaji1.Tables("BrutoBilans")))
+                End Using
+            Finally
+                b.Close()
+            End Try
+        End Using
+    End Sub
+
+    ' The KIF (gkKIF) of the year after the service invoice is posted: one row, the buyer with the invoice's base, tax
+    ' and gross; the KUF (gkKUF) stays empty.
+    <Fact>
+    Public Sub KifShowsThePostedInvoicesVat()
+        Sifre()
+        Using f As New MainForm
+            Dim h = f.Handle
+            ProknjizenaFaktura(f)
+            For Each par In {Tuple.Create(CObj(f.gkKIF), 1), Tuple.Create(CObj(f.gkKUF), 0)}
+                Dim k = Pokreni(Of GKKUFKIFForm)(f, f.rpGK, par.Item1)
+                Try
+                    Assert.Equal(par.Item2, k.GView.RowCount)
+                    If par.Item2 = 1 Then
+                        Assert.Equal("K1", k.GView.GetRowCellValue(0, "P_SIFRA"))
+                        Assert.Equal("Kupac d.o.o.", k.GView.GetRowCellValue(0, "PARTNER"))
+                        Assert.Equal({190D, 32.3D, 222.3D}, {"PDV1", "PDV2", "IZNOS"}.Select(Function(c) CDec(k.GView.GetRowCellValue(0, c))).ToArray())
+                    End If
+                Finally
+                    k.Close()
+                End Try
+            Next
+        End Using
+    End Sub
+
+    ' The VAT return (gkPDVPrijava) for the year: the supplies' base (11) and the output VAT (51) of the posted invoice;
+    ' nothing was bought (21, 41).
+    <Fact>
+    Public Sub VatReturnTotalsThePostedInvoicesBaseAndTax()
+        Sifre()
+        Using f As New MainForm
+            Dim h = f.Handle
+            ProknjizenaFaktura(f)
+            Dim b = Pokreni(Of GKBrutoBilansForm)(f, f.rpGK, f.gkPDVPrijava)
+            Try
+                b.deOdDatum.EditValue = New Date(Now.Year, 1, 1)
+                b.deDoDatum.EditValue = New Date(Now.Year, 12, 31)
+                Using r = CType(b.NapraviIzvjestaj(), GKPDVObrazacReport)
+                    Dim p = r.RmIzvjestaji1.Tables("PDVObrazac").Rows(0)
+                    Assert.Equal({190D, 32.3D, 0D, 0D}, {"P11", "P51", "P21", "P41"}.Select(Function(c) CDec(p(c))).ToArray())
+                End Using
+            Finally
+                b.Close()
+            End Try
+        End Using
+    End Sub
+
+End Class
