@@ -206,14 +206,24 @@ Public Class JobsKnjizenjeTests
             Dim h = f.Handle
             ProknjizenaFaktura(f)
             Dim b = Pokreni(Of GKBrutoBilansForm)(f, f.rpGK, f.gkPDVPrijava)
+            Dim jezik = gLanguage
             Try
                 b.deOdDatum.EditValue = New Date(Now.Year, 1, 1)
                 b.deDoDatum.EditValue = New Date(Now.Year, 12, 31)
+                ' The report reads the language that the main window's language menu sets (its default), which the
+                ' test's hidden main window never builds.
+                gLanguage = "Bosanski"
                 Using r = CType(b.NapraviIzvjestaj(), GKPDVObrazacReport)
                     Dim p = r.RmIzvjestaji1.Tables("PDVObrazac").Rows(0)
                     Assert.Equal({190D, 32.3D, 0D, 0D}, {"P11", "P51", "P21", "P41"}.Select(Function(c) CDec(p(c))).ToArray())
                 End Using
+                ' Print opens the return's preview.
+                Dim prije = Application.OpenForms.Count
+                Klik(b.btnPrintaj)
+                Assert.Equal(prije + 1, Application.OpenForms.Count)
+                Application.OpenForms.Cast(Of Form)().Last().Close()
             Finally
+                gLanguage = jezik
                 b.Close()
             End Try
         End Using
