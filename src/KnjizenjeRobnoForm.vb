@@ -37,6 +37,8 @@ Public Class KnjizenjeRobnoForm
 
     Friend Sub PripremiDokumente()
         ZaKnjizenje = If(DTKnjizenja Is Nothing, New DataTable, DTKnjizenja.Clone)
+        ' The callers' tables have no name, and a table without one cannot be sent to the service.
+        ZaKnjizenje.TableName = "DTKnjizi"
         If DTKnjizenja Is Nothing OrElse nizKnjizi Is Nothing Then Exit Sub
         Dim ids As New HashSet(Of String)(nizKnjizi)
         For Each dr As DataRow In DTKnjizenja.Rows

@@ -41,16 +41,22 @@ Public Class JobsKnjizenjeTests
                    End Sub
         pisi("Partneri", "tblPartneri", {"P_SIFRA", "P_NAZIV", "P_TIP", "P_JIB", "P_Aktivno"}, {New Object() {"K1", "Kupac d.o.o.", "254", "4200000000001", 1}})
         pisi("Konta", "tblKonta", {"K_KONTO", "K_OPISKONTA", "K_TIPKONTA", "K_Aktivno"},
-             {New Object() {"2110", "Kupci u zemlji", "152", 1}, New Object() {"6110", "Prihodi od usluga", Nothing, 1}, New Object() {"4700", "Obaveze za izlazni PDV", Nothing, 1}})
+             {New Object() {"2110", "Kupci u zemlji", "152", 1}, New Object() {"6110", "Prihodi od usluga", Nothing, 1}, New Object() {"6120", "Prihodi od prodaje robe", Nothing, 1},
+              New Object() {"4700", "Obaveze za izlazni PDV", Nothing, 1}})
         pisi("ObrJed", "tblObrJed", {"OJ_ID", "OJ_NAZIV", "OJ_Aktivno"}, {New Object() {"1", "Centrala", 1}})
         pisi("Tarife", "tblTarife", {"TAR_BROJ", "TAR_NAZIV", "TAR_POSTO", "TAR_Aktivno"}, {New Object() {"E", "PDV 17%", "17", 1}})
         pisi("Sklad", "tblSklad", {"SKL_ID", "SKL_NAZIV", "SKL_VRSTA_SKLADISTA", "SKL_AKTIVNO"}, {New Object() {1, "Usluge", 1, 1}})
         pisi("GrupeArtikala", "tblArtGrupe", {"AGP_ID", "AGP_NAZIV"}, {New Object() {"1", "Usluge"}})
-        pisi("Artikli", "tblArtikli", {"ART_SIFRA", "ART_NAZIV", "ART_JM", "ART_GRUPA", "ART_TARIFA", "ART_MASA", "ART_MASABRUTO", "ART_USLUGEPRIHOD"},
-             {New Object() {"U1", "Servis racunara", "h", "1", "E", "50", "58.5", "6110"}, New Object() {"U2", "Odrzavanje mreze", "h", "1", "E", "30", "35.1", "6110"}})
+        pisi("Artikli", "tblArtikli", {"ART_SIFRA", "ART_NAZIV", "ART_JM", "ART_GRUPA", "ART_TARIFA", "ART_VRSTA", "ART_AKTIVNO", "ART_MASA", "ART_MASABRUTO", "ART_USLUGEPRIHOD"},
+             {New Object() {"U1", "Servis racunara", "h", "1", "E", Nothing, Nothing, "50", "58.5", "6110"}, New Object() {"U2", "Odrzavanje mreze", "h", "1", "E", Nothing, Nothing, "30", "35.1", "6110"},
+              New Object() {"A1", "Mlijeko", "l", "1", "E", "0", "true", Nothing, Nothing, "6120"}, New Object() {"A2", "Hljeb", "kom", "1", "E", "0", "true", Nothing, Nothing, "6120"}})
+        ' The wholesale warehouse's prices of the goods and the signed-in user's right on it (as JobsFaktureTests).
+        pisi("SkladCijene_Stream", "tblSkladCijene", {"SKC_SKLADISTE", "SKC_SIFRA", "SKC_NC", "SKC_CIJENABEZ", "SKC_CIJENASA", "SKC_AKTIVNO"},
+             {New Object() {1, "A1", "8", "10", "11.70", "true"}, New Object() {1, "A2", "4", "5", "5.85", "true"}})
+        pisi("SkladUserRights", "tblSkladUserRights", {"SUR_ID", "SUR_USERID", "SUR_SKLADISTE", "SUR_VRSTAPRAVA"}, {New Object() {1, GetUser.UserID, 1, 4}})
         pisi("VrsteNaloga", "tblVrsteNaloga", {"VN", "VN_NAZIV", "VN_Aktivno"}, {New Object() {"10", "Izlazne fakture", 1}})
         Directory.CreateDirectory(Path.Combine(folder, DemoFirma))
-        pisi(Path.Combine(DemoFirma, "MojaFirma"), "MojaFirma", {"FirmaIme", "DomVal", "KontoKupacBHPravno", "KontoIzlazniPDV"}, {New Object() {"Demo d.o.o.", "KM", "2110", "4700"}})
+        pisi(Path.Combine(DemoFirma, "MojaFirma"), "MojaFirma", {"FirmaIme", "DomVal", "RTF", "FakturaText", "PredracunText", "KontoKupacBHPravno", "KontoIzlazniPDV"}, {New Object() {"Demo d.o.o.", "KM", "", "0", "0", "2110", "4700"}})
         Return folder
     End Function
 
@@ -76,7 +82,47 @@ Public Class JobsKnjizenjeTests
         classPartneri.QueuePartneri(1) : classKonta.QueueKonta(1) : classObrJed.QueueObrJed(1) : classVrsteNaloga.QueueVrsteNaloga(1)
         classTarife.QueueTarife(1) : classArtikliKategorije.QueueGrupeArtikala(1) : classArtikal.QueueArtikli(1)
         classSklad.QueueSklad(1) : OsvjeziMojaFirma(gFirmaGUID)
+        classSklad.QueueSkladUserRights(1) : classCjenovnik.QueueSkladCijene_Stream(1)
+        classDrzaveKantoniOpcine.QueueDrzave(1) : classDrzaveKantoniOpcine.QueueKantoni(1) : classDrzaveKantoniOpcine.QueueGradovi(1)
     End Sub
+
+    ''' <summary>Runs the call, answers each message box it opens (yes to a question, else closes it); gives how many.</summary>
+    Private Shared Function Odgovori(ByVal poziv As Action) As Integer
+        Dim n = 0
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim m = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal)
+                                   If m Is Nothing Then Exit Sub
+                                   n += 1
+                                   Dim da = Dugmad(m).FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes OrElse b.Text.Replace("&", "") = "Yes")
+                                   If da Is Nothing Then m.Close() Else da.PerformClick()
+                               End Sub
+            t.Start()
+            poziv()
+            t.Stop()
+        End Using
+        Return n
+    End Function
+
+    Private Shared Iterator Function Dugmad(ByVal c As Control) As IEnumerable(Of Button)
+        For Each d As Control In c.Controls
+            If TypeOf d Is Button Then Yield CType(d, Button)
+            For Each b In Dugmad(d)
+                Yield b
+            Next
+        Next
+    End Function
+
+    ''' <summary>The wholesale invoices of the VP page (FaktureForm), with its Load raised and its list read.</summary>
+    Private Shared Function Fakture(ByVal f As MainForm) As FaktureForm
+        Dim fak = Otvori(Of FaktureForm)(f, f.rpVP, f.btnVPFakture)
+        Dim h = fak.Handle
+        GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(fak, New Object() {EventArgs.Empty})
+        Sacekaj(5)
+        Assert.True(SacekajDok(Function() fak.GCZag.DataSource IsNot Nothing))
+        Return fak
+    End Function
+
 
     ''' <summary>
     ''' Runs the call; the posting dialog (T) it opens gets Knjizi clicked once as it stands (no order number: the warning
@@ -127,6 +173,8 @@ Public Class JobsKnjizenjeTests
             Next
             Dim id = CInt(s.GVZag.GetFocusedRowCellValue(s.colID))
             Assert.True(SacekajDok(Function() classRMSta.PopulateGridStaFakt(id).Rows.Count = 2))
+            ' The screen's own answers of the line saves come back to it before it closes.
+            Sacekaj(10)
             ' The saved invoice as the list shows it on the next opening, its lines read: now it can be posted.
             s.Close()
             s = Pokreni(Of FUFaktureForm)(f, f.rpFU, f.btnFaktureUsluga)
@@ -171,6 +219,72 @@ Public Class JobsKnjizenjeTests
                 b.Close()
             End Try
         End Using
+    End Sub
+
+    ' A wholesale invoice (A1 2 x 10, A2 3 x 5: net 35, VAT 5.95) saved on the VP page's invoices, then posted from the
+    ' list (Knjizi, the goods documents' posting dialog): once without the order's number (warned, nothing posted), then
+    ' on order 10-2. The posted invoice leaves the list, and the trial balance shows the order the server made: the
+    ' buyer's account, the goods' income account and the output VAT account.
+    <Fact>
+    Public Sub PostedWholesaleInvoiceLeavesTheListAndShowsInTheTrialBalance()
+        Sifre()
+        Dim staro = GL_PRO
+        GL_PRO = 1
+        Try
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim fak = Fakture(f)
+                Klik(fak.btnNovoZaglavlje)
+                Odgovori(Sub()
+                             Unesi(fak.txtKupac, "K1")
+                             Unesi(fak.txtKontoPar, "2110")
+                             Unesi(fak.txtObrJed, "1")
+                             Klik(fak.btnSnimiZag)
+                         End Sub)
+                Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID)) > 0))
+                Klik(fak.btnNovaStavka)
+                For Each s In {({"A1", 2D, 10D}), ({"A2", 3D, 5D})}
+                    Odgovori(Sub()
+                                 Unesi(fak.txtSifra, CStr(s(0)))
+                                 Assert.True(SacekajDok(Function() IsNumeric(fak.lblSkladRaspolozivo.Text)))
+                                 fak.ceKolicina.EditValue = s(1)
+                                 Unesi(fak.ceKolicina, CStr(s(1)))
+                                 fak.ceVPC.EditValue = s(2)
+                                 Unesi(fak.ceVPC, CStr(s(2)))
+                             End Sub)
+                    ' Sold over the (empty) stock: yes.
+                    Odgovori(Sub() Klik(fak.btnSnimiSta))
+                Next
+                Assert.True(SacekajDok(Function() fak.GVSta.RowCount = 2 AndAlso Enumerable.Range(0, 2).All(Function(i) CInt(fak.GVSta.GetRowCellValue(i, fak.colRMS_ID)) > 0)))
+                Klik(fak.btnOtkaziSta)
+                Sacekaj(10)
+                ZatvoriPoruke(Sub() fak.Close())
+
+                fak = Fakture(f)
+                Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso fak.GVSta.RowCount = 2 AndAlso fak.btnKnjizi.Enabled))
+                Dim poruke = Proknjizi(Of KnjizenjeRobnoForm)(Sub() Klik(fak.btnKnjizi),
+                                                             Sub(d)
+                                                                 d.lueVN.EditValue = "10"
+                                                                 d.txtNalog.Text = "2"
+                                                             End Sub, Function(d) d.btnKnjizi)
+                Assert.Equal(1, poruke)
+                Assert.Equal(0, fak.GVZag.RowCount)
+                ZatvoriPoruke(Sub() fak.Close())
+
+                Dim b = Pokreni(Of GKBrutoBilansForm)(f, f.rpGK, f.GKBrutoBilans)
+                Try
+                    b.deOdDatum.EditValue = New Date(Now.Year, 1, 1)
+                    b.deDoDatum.EditValue = New Date(Now.Year, 12, 31)
+                    Using r = CType(b.NapraviIzvjestaj(), GKBrutoBilans)
+                        Assert.Equal({"2110:40.95/0.00", "4700:0.00/5.95", "6120:0.00/35.00"}, Stanja(r.RmIzvjestaji1.Tables("BrutoBilans")))
+                    End Using
+                Finally
+                    b.Close()
+                End Try
+            End Using
+        Finally
+            GL_PRO = staro
+        End Try
     End Sub
 
     ' The KIF (gkKIF) of the year after the service invoice is posted: one row, the buyer with the invoice's base, tax
