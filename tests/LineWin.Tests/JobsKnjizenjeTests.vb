@@ -187,6 +187,8 @@ Public Class JobsKnjizenjeTests
             Assert.Equal(1, poruke)
             Return id
         Finally
+            ' The screen's background reads (the years' list it refreshes after the posting) answer before it closes.
+            Sacekaj(10)
             s.Close()
         End Try
     End Function
@@ -269,6 +271,7 @@ Public Class JobsKnjizenjeTests
                                                              End Sub, Function(d) d.btnKnjizi)
                 Assert.Equal(1, poruke)
                 Assert.Equal(0, fak.GVZag.RowCount)
+                Sacekaj(10)
                 ZatvoriPoruke(Sub() fak.Close())
 
                 Dim b = Pokreni(Of GKBrutoBilansForm)(f, f.rpGK, f.GKBrutoBilans)
