@@ -16,6 +16,9 @@ Partial Public Class Store
                 Proknjizi(firma, ids, Convert.ToString(ulaz("VN")), Convert.ToString(ulaz("Nalog")), CDate(ulaz("DatNalog")), Convert.ToString(ulaz("Opis")))
                 Return New Dictionary(Of String, Object) From {{"", ""}}
             Case "Knjizenje_Robno"
+                ' Only the invoices (kinds 21-23) are posted here; the other documents (calculations, incoming invoices)
+                ' are answered as any other operation.
+                If Not {21, 22, 23}.Contains(CInt(ulaz("VD"))) Then Return Nothing
                 Dim dokumenti = CType(ulaz("DTKnjizi"), DataTable)
                 Dim ids = dokumenti.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("ID"))).ToList()
                 Proknjizi(firma, ids, Convert.ToString(ulaz("VN")), Convert.ToString(ulaz("Nalog")), CDate(ulaz("DatumNaloga")), Convert.ToString(ulaz("Opis")))
