@@ -66,7 +66,7 @@ Partial Public Class FaktureForm
 
     ''' <summary>
     ''' The warehouses of the screen's kind that the user has a right on, as KalkulacijeForm binds them:
-    ''' the first is focused and its headers load.
+    ''' the first (or the hotel's warehouse, HotelSklad, which the hotel's ribbon item sets) is focused and its headers load.
     ''' </summary>
     Private Sub PopulateTLV()
         dtTLV = classSklad.PopulateSkladistaTLV(VrstaSkladista, True, -1)
@@ -76,6 +76,7 @@ Partial Public Class FaktureForm
         TLV.ExpandAll()
         If TLV.AllNodesCount > 1 Then
             TLV.MoveNext()
+            If HotelSklad <> 0 AndAlso TLV.FindNodeByFieldValue("SKL_ID", CShort(HotelSklad)) IsNot Nothing Then TLV.FocusedNode = TLV.FindNodeByFieldValue("SKL_ID", CShort(HotelSklad))
             _Konto = CShort(TLV.FocusedNode.GetDisplayText(tlvSKL_ID))
             PostaviPravo(_Konto)
             PopulateGridZagPrekoKlase()

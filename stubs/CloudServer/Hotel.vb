@@ -17,7 +17,7 @@ Partial Public Class Store
 
     ''' <summary>The answer of one of the hotel's computed operations, or Nothing for any other operation.</summary>
     Private Function HotelObracun(firma As String, op As Operacija, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
-        If Not {"FrontDesk_PopulateSC", "FrontDesk_PopulateTipKat", "Zurnal_Snimi", "Zurnal_Load", "Zurnal_PopulateGrid", "Posjete_getSaldo", "Folio_PopulateGCGosti", "Folio_PopulateFolio", "Blagajna_PopulateRepositoryNacinPlacanja", "Fakture_PopulateGridSource", "Fakture_GetSaldo", "Fakture_NovaFaktura", "Cleaning_Maintenance_Poruke_Nepotvrdjeno_PopulateGrid", "Cleaning_Maintenance_Poruke_Nepotvdjeno_BrzaPromjenaStatusa", "Cleaning_Maintenance_Poruke_Nepotvdjeno_PromjeniSve", "Historija_PopulateGCGosti", "Historija_PopulateCGHistory", "Rates_PopulateGridTipKat", "Rates_PopulateCBOUsluge", "Rates_PopulateGrid", "Rates_Snimi", "Rates_LoadFields", "Rates_Brisi", "Statistika", "Resources_PopulatePG_Po_Sobama", "Complexi_PopulateGridArtikal", "Complexi_PopulateGridArtikal2", "Complexi_Snimi", "Complexi_LoadFields", "Complexi_Brisi"}.Contains(op.Name) Then Return Nothing
+        If Not {"FrontDesk_PopulateSC", "FrontDesk_PopulateTipKat", "Zurnal_Snimi", "Zurnal_Load", "Zurnal_PopulateGrid", "Posjete_getSaldo", "Folio_PopulateGCGosti", "Folio_PopulateFolio", "Blagajna_PopulateRepositoryNacinPlacanja", "Fakture_PopulateGridSource", "Fakture_GetSaldo", "Fakture_NovaFaktura", "Cleaning_Maintenance_Poruke_Nepotvrdjeno_PopulateGrid", "Cleaning_Maintenance_Poruke_Nepotvdjeno_BrzaPromjenaStatusa", "Cleaning_Maintenance_Poruke_Nepotvdjeno_PromjeniSve", "Historija_PopulateGCGosti", "Historija_PopulateCGHistory", "Rates_PopulateGridTipKat", "Rates_PopulateCBOUsluge", "Rates_PopulateGrid", "Rates_Snimi", "Rates_LoadFields", "Rates_Brisi", "Statistika", "Resources_PopulatePG_Po_Sobama", "Complexi_PopulateGridArtikal", "Complexi_PopulateGridArtikal2", "Complexi_Snimi", "Complexi_LoadFields", "Complexi_Brisi", "Zurnal_Knjizi", "PovratNaloga_PopulateLV", "PovratNaloga_Execute"}.Contains(op.Name) Then Return Nothing
         Dim redovi = Function(porodica As String) As List(Of DataRow)
                          Dim ds = Kept(firma, porodica, False)
                          Return If(ds Is Nothing OrElse ds.Tables.Count = 0, New List(Of DataRow), ds.Tables(0).Rows.Cast(Of DataRow)().ToList())
@@ -337,6 +337,29 @@ Partial Public Class Store
                     Next
                     izlaz("") = id
                     Return izlaz
+                Case "Zurnal_Knjizi", "PovratNaloga_Execute"
+                    ' The posting of the property's journal of the day to the ledger: its lines marked with the order (kind, number, date);
+                    ' the take-back clears the marks of the order's lines.
+                    Dim jt = Kept(firma, "Zurnal", True).Tables(0)
+                    For Each k In {"Z_VN", "Z_NALOG", "Z_DATNALOG"}.Where(Function(x) Not jt.Columns.Contains(x))
+                        jt.Columns.Add(k, If(k = "Z_DATNALOG", GetType(Date), GetType(String)))
+                    Next
+                    For Each z As DataRow In jt.Rows
+                        If op.Name = "Zurnal_Knjizi" AndAlso s(z("Z_ObjekatID")) = s(vrijednost("ObjekatID")) AndAlso CDate(z("Z_DATUM")).Date = CDate(vrijednost("Datum")).Date Then
+                            z("Z_VN") = vrijednost("VN") : z("Z_NALOG") = vrijednost("Nalog") : z("Z_DATNALOG") = CDate(vrijednost("DatNalog")).Date
+                        ElseIf op.Name = "PovratNaloga_Execute" AndAlso s(z("Z_VN")) = s(vrijednost("VN")) AndAlso s(z("Z_NALOG")) = s(vrijednost("NALOG")) Then
+                            z("Z_VN") = DBNull.Value : z("Z_NALOG") = DBNull.Value : z("Z_DATNALOG") = DBNull.Value
+                        End If
+                    Next
+                    izlaz("") = ""
+                    Return izlaz
+                Case "PovratNaloga_PopulateLV"
+                    ' The orders the property's journal was posted with in the year: kind, number, date, debit and credit.
+                    Dim t = odgovor.Tables.Add("Nalozi")
+                    t.Columns.Add("Z_VN") : t.Columns.Add("Z_NALOG") : t.Columns.Add("Z_DATNALOG", GetType(Date)) : t.Columns.Add("DUGUJE", GetType(Decimal)) : t.Columns.Add("POTRAZUJE", GetType(Decimal))
+                    For Each g In zurnal.Where(Function(z) z.Table.Columns.Contains("Z_VN") AndAlso s(z("Z_VN")) <> "" AndAlso s(z("Z_ObjekatID")) = s(vrijednost("ObjekatID")) AndAlso CDate(z("Z_DATNALOG")).Year = CInt(vrijednost("Godina"))).GroupBy(Function(z) s(z("Z_VN")) & "|" & s(z("Z_NALOG")))
+                        t.Rows.Add(g.First()("Z_VN"), g.First()("Z_NALOG"), g.First()("Z_DATNALOG"), g.Sum(Function(z) broj(z("Z_DUGUJE"))), g.Sum(Function(z) broj(z("Z_POTRAZUJE"))))
+                    Next
                 Case "Posjete_getSaldo"
                     ' What the partner owes: its stays' journal debit less their credit.
                     izlaz("") = linijePartnera(s(vrijednost("PartnerID"))).Sum(Function(z) broj(z("Z_DUGUJE")) - broj(z("Z_POTRAZUJE")))

@@ -21,7 +21,7 @@ Public Class JobsHotelTests
     End Sub
 
     ''' <summary>A seed folder with the company's retail and wholesale warehouses (the program has no save of a warehouse).</summary>
-    Private Shared Function Skladista() As String
+    Friend Shared Function Skladista() As String
         Dim folder = Path.Combine(Path.GetTempPath(), "JobsHotelSeed")
         Directory.CreateDirectory(folder)
         File.WriteAllText(Path.Combine(folder, "Sklad.xml"), "<Sklad><tblSklad><SKL_ID>10</SKL_ID><SKL_NAZIV>Recepcija</SKL_NAZIV><SKL_VRSTA_SKLADISTA>2</SKL_VRSTA_SKLADISTA><SKL_AKTIVNO>true</SKL_AKTIVNO></tblSklad>" &
@@ -58,7 +58,7 @@ Public Class JobsHotelTests
                                                              End Function)
 
     ''' <summary>Lets the main window's code-list loads on worker threads finish.</summary>
-    Private Shared Sub SacekajUcitavanja()
+    Friend Shared Sub SacekajUcitavanja()
         Dim najvise, io, slobodno As Integer
         Threading.ThreadPool.GetMaxThreads(najvise, io)
         Sacekaj(5)
@@ -74,7 +74,7 @@ Public Class JobsHotelTests
     End Sub
 
     ''' <summary>The main window as the program starts it for the signed-in user, then the licence flags of the pages.</summary>
-    Private Shared Function Glavna() As MainForm
+    Friend Shared Function Glavna() As MainForm
         gAutoLoginKorisnik = "admin"
         gAutoLoginPassword = "admin123"
         Dim f As New MainForm
@@ -105,12 +105,12 @@ Public Class JobsHotelTests
         Return f.MdiChildren.OfType(Of T)().Single()
     End Function
 
-    Private Shared Function Redovi(ByVal g As DevExpress.XtraGrid.Views.Grid.GridView) As List(Of DataRow)
+    Friend Shared Function Redovi(ByVal g As DevExpress.XtraGrid.Views.Grid.GridView) As List(Of DataRow)
         Return Enumerable.Range(0, g.RowCount).Select(Function(r) g.GetDataRow(r)).ToList()
     End Function
 
     ''' <summary>The hotel property the hotel screens work on, saved and made the front desk through the property list.</summary>
-    Private Shared Sub Hotel(ByVal f As MainForm)
+    Friend Shared Sub Hotel(ByVal f As MainForm)
         Dim o = Otvori(Of ObjektiForm)(f, f.rpHOTEL, f.hotObjekti)
         Klik(o.btnNovi)
         o.txtID.Text = "1"
@@ -125,7 +125,7 @@ Public Class JobsHotelTests
     End Sub
 
     ''' <summary>The room types and categories of the property, saved through their own screen.</summary>
-    Private Shared Sub TipoviKategorije(ByVal f As MainForm)
+    Friend Shared Sub TipoviKategorije(ByVal f As MainForm)
         For Each par In {({"DBL", "Dvokrevetna"}), ({"LUX", "Lux"})}
             Dim s = Otvori(Of SobeTipoviForm)(f, f.rpHOTEL, If(par(0) = "DBL", f.hotTipoviSoba, f.hotKategorijeSoba))
             s.txtID.Text = par(0)
@@ -136,7 +136,7 @@ Public Class JobsHotelTests
     End Sub
 
     ''' <summary>Rooms 101 and 102 of the property, saved through the room list.</summary>
-    Private Shared Sub SobeHotela(ByVal f As MainForm)
+    Friend Shared Sub SobeHotela(ByVal f As MainForm)
         Dim s = Otvori(Of SobeForm)(f, f.rpHOTEL, f.hotSobe)
         For Each broj In {"101", "102"}
             Klik(s.btnNovi)
@@ -154,7 +154,7 @@ Public Class JobsHotelTests
     End Sub
 
     ''' <summary>Walk-ins (today to tomorrow, checked in) of the given guests (partners), one a room, saved in the visit window; their stay ids.</summary>
-    Private Shared Function Boravci(ByVal f As MainForm, ByVal gosti As String()) As List(Of Integer)
+    Friend Shared Function Boravci(ByVal f As MainForm, ByVal gosti As String()) As List(Of Integer)
         Dim ids As New List(Of Integer)
         For i = 0 To gosti.Length - 1
             Dim w As PosjeteSingleWin = Nothing
@@ -259,7 +259,7 @@ Public Class JobsHotelTests
     End Sub
 
     ''' <summary>Minibar drinks (extras, kind 2) posted to the stays, one a stay, through the extras window.</summary>
-    Private Shared Sub Pica(ByVal f As MainForm, ByVal boravci As List(Of Integer), ByVal kolicine As Integer())
+    Friend Shared Sub Pica(ByVal f As MainForm, ByVal boravci As List(Of Integer), ByVal kolicine As Integer())
         Dim x As ExtraSingle = Otvori(Of ExtraSingle)(f, f.rpHOTEL, f.hotExtraPrint)
         For i = 0 To boravci.Count - 1
             x.txtBoravak.Text = boravci(i).ToString()
@@ -312,7 +312,7 @@ Public Class JobsHotelTests
     End Sub
 
     ''' <summary>Runs the call and answers each message box it opens: yes to a question, else closes it; gives how many.</summary>
-    Private Shared Function Da(ByVal poziv As Action) As Integer
+    Friend Shared Function Da(ByVal poziv As Action) As Integer
         Dim broj = 0
         Using t As New Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()

@@ -238,10 +238,13 @@ Namespace DevExpress.XtraTreeList
             Next
         End Sub
 
-        Public ReadOnly Property FocusedNode As TreeListNode
+        Public Property FocusedNode As TreeListNode
             Get
                 Return _focused
             End Get
+            Set(value As TreeListNode)
+                SetFocusedNode(value)
+            End Set
         End Property
 
         Private Sub SetFocusedNode(node As TreeListNode)
