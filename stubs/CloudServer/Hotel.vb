@@ -17,7 +17,7 @@ Partial Public Class Store
 
     ''' <summary>The answer of one of the hotel's computed operations, or Nothing for any other operation.</summary>
     Private Function HotelObracun(firma As String, op As Operacija, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
-        If Not {"FrontDesk_PopulateSC", "FrontDesk_PopulateTipKat", "Zurnal_Snimi", "Zurnal_Load", "Zurnal_PopulateGrid", "Posjete_getSaldo", "Folio_PopulateGCGosti", "Folio_PopulateFolio", "Blagajna_PopulateRepositoryNacinPlacanja", "Fakture_PopulateGridSource", "Fakture_GetSaldo", "Fakture_NovaFaktura", "Cleaning_Maintenance_Poruke_Nepotvrdjeno_PopulateGrid", "Cleaning_Maintenance_Poruke_Nepotvdjeno_BrzaPromjenaStatusa", "Cleaning_Maintenance_Poruke_Nepotvdjeno_PromjeniSve", "Historija_PopulateGCGosti", "Historija_PopulateCGHistory", "Rates_PopulateGridTipKat", "Rates_PopulateCBOUsluge", "Rates_PopulateGrid", "Rates_Snimi", "Rates_LoadFields", "Rates_Brisi", "Statistika", "Resources_PopulatePG_Po_Sobama", "Complexi_PopulateGridArtikal", "Complexi_PopulateGridArtikal2", "Complexi_Snimi", "Complexi_LoadFields", "Complexi_Brisi", "Zurnal_Knjizi", "PovratNaloga_PopulateLV", "PovratNaloga_Execute"}.Contains(op.Name) Then Return Nothing
+        If Not {"FrontDesk_PopulateSC", "FrontDesk_PopulateTipKat", "Zurnal_Snimi", "Zurnal_Load", "Zurnal_PopulateGrid", "Posjete_getSaldo", "Folio_PopulateGCGosti", "Folio_PopulateFolio", "Blagajna_PopulateRepositoryNacinPlacanja", "Fakture_PopulateGridSource", "Fakture_GetSaldo", "Fakture_NovaFaktura", "Cleaning_Maintenance_Poruke_Nepotvrdjeno_PopulateGrid", "Cleaning_Maintenance_Poruke_Nepotvdjeno_BrzaPromjenaStatusa", "Cleaning_Maintenance_Poruke_Nepotvdjeno_PromjeniSve", "Historija_PopulateGCGosti", "Historija_PopulateCGHistory", "Rates_PopulateGridTipKat", "Rates_PopulateCBOUsluge", "Rates_PopulateGrid", "Rates_Snimi", "Rates_LoadFields", "Rates_Brisi", "Statistika", "Resources_PopulatePG_Po_Sobama", "Complexi_PopulateGridArtikal", "Complexi_PopulateGridArtikal2", "Complexi_Snimi", "Complexi_LoadFields", "Complexi_Brisi", "Zurnal_Knjizi", "PovratNaloga_PopulateLV", "PovratNaloga_Execute", "Izvjestaj_PoNacionalnosti"}.Contains(op.Name) Then Return Nothing
         Dim redovi = Function(porodica As String) As List(Of DataRow)
                          Dim ds = Kept(firma, porodica, False)
                          Return If(ds Is Nothing OrElse ds.Tables.Count = 0, New List(Of DataRow), ds.Tables(0).Rows.Cast(Of DataRow)().ToList())
@@ -359,6 +359,20 @@ Partial Public Class Store
                     t.Columns.Add("Z_VN") : t.Columns.Add("Z_NALOG") : t.Columns.Add("Z_DATNALOG", GetType(Date)) : t.Columns.Add("DUGUJE", GetType(Decimal)) : t.Columns.Add("POTRAZUJE", GetType(Decimal))
                     For Each g In zurnal.Where(Function(z) z.Table.Columns.Contains("Z_VN") AndAlso s(z("Z_VN")) <> "" AndAlso s(z("Z_ObjekatID")) = s(vrijednost("ObjekatID")) AndAlso CDate(z("Z_DATNALOG")).Year = CInt(vrijednost("Godina"))).GroupBy(Function(z) s(z("Z_VN")) & "|" & s(z("Z_NALOG")))
                         t.Rows.Add(g.First()("Z_VN"), g.First()("Z_NALOG"), g.First()("Z_DATNALOG"), g.Sum(Function(z) broj(z("Z_DUGUJE"))), g.Sum(Function(z) broj(z("Z_POTRAZUJE"))))
+                    Next
+                Case "Izvjestaj_PoNacionalnosti"
+                    ' The guests by their country (kind 0, the stays): arrivals in the period (F4) and the nights of the stays in it (F5).
+                    Dim t = odgovor.Tables.Add("DTFields5Group")
+                    For Each k In {"GRUPA", "F1", "F2", "F3"}
+                        t.Columns.Add(k)
+                    Next
+                    t.Columns.Add("F4", GetType(Decimal)) : t.Columns.Add("F5", GetType(Decimal))
+                    Dim od = CDate(vrijednost("OdDat")).Date, doDana = CDate(vrijednost("DoDat")).Date.AddDays(1)
+                    Dim drzave = redovi("Drzave")
+                    For Each g In posjete.Where(Function(p) CShort(vrijednost("Vrsta")) = 0 AndAlso dan(p, "POSS_ODBOR", "POSS_ODREZ").Date < doDana AndAlso dan(p, "POSS_DOBOR", "POSS_DOREZ").Date > od).GroupBy(Function(p) s(p("POSS_DRZAVAID")))
+                        Dim ime = drzave.Where(Function(x) s(x("DRZAVA_ID")) = g.Key).Select(Function(x) s(x("DR_IME"))).FirstOrDefault()
+                        t.Rows.Add("", ime, "", "", g.Count(Function(p) dan(p, "POSS_ODBOR", "POSS_ODREZ").Date >= od),
+                                   g.Sum(Function(p) Math.Max(0, (New Date(Math.Min(doDana.Ticks, dan(p, "POSS_DOBOR", "POSS_DOREZ").Date.Ticks)) - New Date(Math.Max(od.Ticks, dan(p, "POSS_ODBOR", "POSS_ODREZ").Date.Ticks))).Days)))
                     Next
                 Case "Posjete_getSaldo"
                     ' What the partner owes: its stays' journal debit less their credit.

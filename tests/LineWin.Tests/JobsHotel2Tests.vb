@@ -95,10 +95,42 @@ Public Class JobsHotel2Tests
             Assert.Equal(1, JobsHotelTests.Da(Sub() Klik(p.btnPovrat)))
             Assert.Equal(0, p.GVNalozi.RowCount)
             p.Close()
-            ' The journal's lines are no longer posted.
-            Pritisni(z.popup_RefreshZurnalA)
-            Assert.All(JobsHotelTests.Redovi(gv), Sub(r) Assert.Equal("", NullToPrazno(r("Z_VN"))))
             z.Close()
+            ' The journal's lines are no longer posted.
+            z = Otvori(Of HotelZurnalForm)(f, f.rpHOTEL, f.hotZurnal)
+            Dim ponovo = JobsHotelTests.Redovi(CType(z.GControl.MainView, DevExpress.XtraGrid.Views.Grid.GridView))
+            Assert.Equal(2, ponovo.Count)
+            Assert.All(ponovo, Sub(r) Assert.Equal("", NullToPrazno(r("Z_VN"))))
+            z.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub HotelGuestsByNationalityCountTheArrivalsAndNightsOfThePeriodsStays()
+        Using f = JobsHotelTests.Glavna()
+            JobsHotelTests.Hotel(f)
+            JobsHotelTests.TipoviKategorije(f)
+            JobsHotelTests.SobeHotela(f)
+            JobsHotelTests.Boravci(f, {"G1", "G2"})
+            Dim i = Otvori(Of HotelIzvjestajiForm)(f, f.rpHOTEL, f.HOT_Nacionalost)
+            i.deOdDatuma.EditValue = Today
+            i.deDodatuma.EditValue = Today
+            ' The print: its preview opens.
+            Dim prije = Application.OpenForms.Count
+            Klik(i.btnPrintaj)
+            Dim pregled = Application.OpenForms.Cast(Of Form)().Skip(prije).ToList()
+            Assert.Single(pregled)
+            pregled(0).Close()
+            ' The report the print makes (the stays, kind 0): one country, two arrivals, two nights; a period before them gives no row.
+            Using r As New ListReport5Grupa("Hotel_PoNacionalnosti", CShort(i.rgTip.EditValue), CDate(i.deOdDatuma.EditValue), "", CDate(i.deDodatuma.EditValue), False, False)
+                Dim redovi = CType(r.DataSource, DataTable).Rows.Cast(Of DataRow)().ToList()
+                Assert.Equal(1, redovi.Count)
+                Assert.Equal({"Bosna i Hercegovina", "2", "2"}, {CStr(redovi(0)("F1")), CDec(redovi(0)("F4")).ToString(), CDec(redovi(0)("F5")).ToString()})
+            End Using
+            Using r As New ListReport5Grupa("Hotel_PoNacionalnosti", 0S, Today.AddDays(-10), "", Today.AddDays(-5), False, False)
+                Assert.Equal(0, CType(r.DataSource, DataTable).Rows.Count)
+            End Using
+            i.Close()
         End Using
     End Sub
 
