@@ -11,6 +11,8 @@
 ' a room type and category's services in the hotel's warehouse, family "Rates") and the property's statistics (Statistika:
 ' each room's stays, nights and charges in the period; Resources_PopulatePG_Po_Sobama: the rooms' free days) and the
 ' packages (Complexi_*: a service's parts, family "Complexi").
+' Also the journal's posting to the ledger and its take-back (Zurnal_Knjizi, PovratNaloga_PopulateLV / _Execute: the
+' journal lines marked with the order) and the guests by nationality (Izvjestaj_PoNacionalnosti, from the stays).
 Imports System.Reflection
 
 Partial Public Class Store
