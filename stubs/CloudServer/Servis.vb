@@ -23,7 +23,7 @@ Partial Public Class Store
                 Return New Dictionary(Of String, Object) From {{"", If(red Is Nothing, "", Convert.ToString(red(pre & "NAZIV")))}, {"sMessage", ""}}
             End SyncLock
         End If
-        If op.Contract = "ICloudServisiVozila" AndAlso (op.Name.StartsWith("Vozila_") OrElse op.Name.StartsWith("Nalozi_")) Then Return Vozila(op, firma, ulaz)
+        If op.Contract = "ICloudServisiVozila" AndAlso (op.Name.StartsWith("Vozila_") OrElse op.Name.StartsWith("Nalozi_") OrElse op.Name.StartsWith("Normativi_")) Then Return Vozila(op, firma, ulaz)
         If op.Contract <> "ICloudReal" OrElse Not {"Ugovori_PopulateGrid", "Eurostat_PopulateUgovori", "Eurostat_PopulateEurostat", "EuroStat_Snimi"}.Contains(op.Name) Then Return Nothing
         SyncLock _lock
             Dim ds = Kept(firma, "Eurostat", True)
@@ -262,6 +262,60 @@ Partial Public Class Store
                             If v IsNot Nothing Then r("AUTO") = String.Join(" ", {Convert.ToString(v("MODEL")), Convert.ToString(v("TREN_TABLICA"))}.Where(Function(x) x <> ""))
                         Next
                     End If
+                    pogled.Tables.Add(k)
+                Case "Nalozi_SaveSta", "Nalozi_LoadSta", "Nalozi_PopulateGrid_Sta", "Nalozi_BrisiSta"
+                    ' A work order's lines (SVNaloziSta): kept as sent (family Nalozi_Sta), a new one under a new id; the order's
+                    ' list names each line's article and unit as the article list keeps them.
+                    Dim stavke = Kept(firma, "Nalozi_Sta", True)
+                    If op.Name = "Nalozi_SaveSta" AndAlso stavke.Tables.Count = 0 Then stavke.Tables.Add(CType(ulaz("DS"), DataSet).Tables(0).Clone())
+                    Dim st = If(stavke.Tables.Count = 0, New DataTable("NaloziSta"), stavke.Tables(0))
+                    Dim id = If(op.Name = "Nalozi_PopulateGrid_Sta", -1, CInt(ulaz("StaID")))
+                    If op.Name <> "Nalozi_LoadSta" AndAlso op.Name <> "Nalozi_PopulateGrid_Sta" Then
+                        For Each r In st.Rows.Cast(Of DataRow)().Where(Function(x) CInt(x("SES_ID")) = id).ToList()
+                            st.Rows.Remove(r)
+                        Next
+                        If op.Name = "Nalozi_BrisiSta" Then Return New Dictionary(Of String, Object) From {{"", ""}}
+                        If id <= 0 Then id = st.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("SES_ID"))).DefaultIfEmpty(0).Max() + 1
+                        st.ImportRow(CType(ulaz("DS"), DataSet).Tables(0).Rows(0))
+                        st.Rows(st.Rows.Count - 1)("SES_ID") = id
+                        Return New Dictionary(Of String, Object) From {{"", id}}
+                    End If
+                    Dim k = st.Clone()
+                    For Each r As DataRow In st.Rows
+                        If If(op.Name = "Nalozi_LoadSta", CInt(r("SES_ID")) = id, CInt(r("SEZ_ID")) = CInt(ulaz("ZagID"))) Then k.ImportRow(r)
+                    Next
+                    If op.Name = "Nalozi_PopulateGrid_Sta" Then
+                        k.Columns.Add("ART_NAZIV") : k.Columns.Add("ART_JM") : k.Columns.Add("VRSTASERVISA")
+                        For Each r As DataRow In k.Rows
+                            r("ART_NAZIV") = naziv(tablica("Artikli"), "ART_SIFRA", r("SES_SIFRA"), "ART_NAZIV")
+                            r("ART_JM") = naziv(tablica("Artikli"), "ART_SIFRA", r("SES_SIFRA"), "ART_JM")
+                        Next
+                    End If
+                    pogled.Tables.Add(k)
+                Case "Normativi_Snimi", "Normativi_Brisi", "Normativi_PopulateGrid", "Normativi_LoadStavke"
+                    ' The service norms (SVNormativiForm): a norm is its name (TEM_NAZIV) and its lines (article, quantity); a save
+                    ' replaces the name's lines (family Normativi), the list gives each name once, the lines those of a name.
+                    Dim norme = Kept(firma, "Normativi", True)
+                    If norme.Tables.Count = 0 Then
+                        Dim nova = norme.Tables.Add("Normativi")
+                        nova.Columns.Add("TEM_NAZIV") : nova.Columns.Add("TEM_SIFRA") : nova.Columns.Add("TEM_KOL", GetType(Decimal)) : nova.Columns.Add("ART_NAZIV")
+                    End If
+                    Dim t = norme.Tables(0)
+                    If op.Name = "Normativi_Snimi" OrElse op.Name = "Normativi_Brisi" Then
+                        For Each r In t.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("TEM_NAZIV")) = Convert.ToString(ulaz("Naziv"))).ToList()
+                            t.Rows.Remove(r)
+                        Next
+                        If op.Name = "Normativi_Snimi" Then
+                            For Each r As DataRow In CType(ulaz("DSStavke"), DataSet).Tables(0).Rows
+                                t.Rows.Add(ulaz("Naziv"), r("TEM_SIFRA"), r("TEM_KOL"), r("ART_NAZIV"))
+                            Next
+                        End If
+                        Return New Dictionary(Of String, Object) From {{"", ""}}
+                    End If
+                    Dim k = t.Clone()
+                    For Each r As DataRow In t.Rows
+                        If If(op.Name = "Normativi_LoadStavke", Convert.ToString(r("TEM_NAZIV")) = Convert.ToString(ulaz("Naziv")), Not k.Rows.Cast(Of DataRow)().Any(Function(x) Convert.ToString(x("TEM_NAZIV")) = Convert.ToString(r("TEM_NAZIV")))) Then k.ImportRow(r)
+                    Next
                     pogled.Tables.Add(k)
                 Case Else
                     Return Nothing
