@@ -265,7 +265,8 @@ Partial Public Class Store
                     pogled.Tables.Add(k)
                 Case "Nalozi_SaveSta", "Nalozi_LoadSta", "Nalozi_PopulateGrid_Sta", "Nalozi_BrisiSta"
                     ' A work order's lines (SVNaloziSta): kept as sent (family Nalozi_Sta), a new one under a new id; the order's
-                    ' list names each line's article and unit as the article list keeps them.
+                    ' list names each line's article and unit as the article list keeps them, and gives its kind of service (the id, which
+                    ' the program turns into its name).
                     Dim stavke = Kept(firma, "Nalozi_Sta", True)
                     If op.Name = "Nalozi_SaveSta" AndAlso stavke.Tables.Count = 0 Then stavke.Tables.Add(CType(ulaz("DS"), DataSet).Tables(0).Clone())
                     Dim st = If(stavke.Tables.Count = 0, New DataTable("NaloziSta"), stavke.Tables(0))
@@ -289,6 +290,7 @@ Partial Public Class Store
                         For Each r As DataRow In k.Rows
                             r("ART_NAZIV") = naziv(tablica("Artikli"), "ART_SIFRA", r("SES_SIFRA"), "ART_NAZIV")
                             r("ART_JM") = naziv(tablica("Artikli"), "ART_SIFRA", r("SES_SIFRA"), "ART_JM")
+                            r("VRSTASERVISA") = r("SES_VRSTASERVISAID")
                         Next
                     End If
                     pogled.Tables.Add(k)
