@@ -24,6 +24,41 @@ Partial Public Class Store
             End SyncLock
         End If
         If op.Contract = "ICloudServisiVozila" AndAlso (op.Name.StartsWith("Vozila_") OrElse op.Name.StartsWith("Nalozi_") OrElse op.Name.StartsWith("Normativi_")) Then Return Vozila(op, firma, ulaz)
+        If op.Contract = "ICloudReal" AndAlso op.Name = "Statistika_PopulateGrid" Then
+            ' The real-estate statistics (RealReportForm): a row for each kept lease contract with its property, number, tenant,
+            ' status (its id) and kind of business by name; the invoiced columns stay empty (no invoices are made from contracts here).
+            SyncLock _lock
+                Dim naziv = Function(porodica As String, kljuc As String, id As Object, polje As String) As String
+                                Dim k = Kept(firma, porodica, False)
+                                If k Is Nothing OrElse k.Tables.Count = 0 OrElse Not k.Tables(0).Columns.Contains(kljuc) Then Return ""
+                                Dim r = k.Tables(0).Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x(kljuc)) = Convert.ToString(id))
+                                Return If(r Is Nothing, "", Convert.ToString(r(polje)))
+                            End Function
+                Dim t As New DataTable("Statistika")
+                For Each c In {"OBJEKAT", "UGOVOR", "ZAKUPAC", "STATUS", "VRSTADJELATNOSTI", "PROSTOR", "ETAZA", "OZNAKA", "VRSTAIZVEDBE", "USLUGA"}
+                    t.Columns.Add(c)
+                Next
+                t.Columns.Add("MJESEC", GetType(Integer)) : t.Columns.Add("GODINA", GetType(Integer))
+                For Each c In {"KOLICINA", "VPV", "MPV", "POPUSTV", "POVRSINA", "FAKTURNAPOVRSINA"}
+                    t.Columns.Add(c, GetType(Decimal))
+                Next
+                Dim ugovori = Kept(firma, "Ugovori", False)
+                If ugovori IsNot Nothing AndAlso ugovori.Tables.Count > 0 Then
+                    For Each u As DataRow In ugovori.Tables(0).Rows
+                        Dim r = t.NewRow()
+                        r("OBJEKAT") = naziv("RealObjekti", "OB_ID", u("UG_OBJEKATID"), "OB_NAZIV")
+                        r("UGOVOR") = u("UG_BROJUGOVORA")
+                        r("ZAKUPAC") = naziv("Partneri", "P_SIFRA", u("UG_ZAKUPACID"), "P_NAZIV")
+                        r("STATUS") = u("UG_STATUSUGOVORAID")
+                        r("VRSTADJELATNOSTI") = naziv("VrstaDjelatnosti", "VD_ID", u("UG_VRSTADJELATNOSTIID"), "VD_NAZIV")
+                        t.Rows.Add(r)
+                    Next
+                End If
+                Dim pogled As New DataSet("DS")
+                pogled.Tables.Add(t)
+                Return New Dictionary(Of String, Object) From {{"", Zip.Spakuj(pogled)}, {"sMessage", ""}}
+            End SyncLock
+        End If
         If op.Contract <> "ICloudReal" OrElse Not {"Ugovori_PopulateGrid", "Eurostat_PopulateUgovori", "Eurostat_PopulateEurostat", "EuroStat_Snimi"}.Contains(op.Name) Then Return Nothing
         SyncLock _lock
             Dim ds = Kept(firma, "Eurostat", True)

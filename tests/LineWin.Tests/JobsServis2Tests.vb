@@ -266,4 +266,53 @@ Public Class JobsServis2Tests
         End Using
     End Sub
 
+
+    ''' <summary>A real-estate object (property) saved through its screen (warehouse 2).</summary>
+    Private Shared Sub RealObjekat(ByVal f As MainForm, ByVal id As String, ByVal naziv As String)
+        Dim o = Otvori(Of RealObjektiForm)(f, f.rpREAL, f.realObjekti)
+        Klik(o.btnNovi)
+        o.txtID.Text = id
+        o.txtNaziv.Text = naziv
+        o.cboSkladiste.EditValue = 2
+        Klik(o.btnPrintaj)
+        o.Close()
+    End Sub
+
+    ' The real-estate statistics (btnRealExcel): two properties, a kind of business and a lease contract on each (tenants
+    ' K1, K2) made through their screens; the statistics screen's pivot shows a row for each contract with its property,
+    ' tenant and kind of business by name.
+    <Fact>
+    Public Sub RealExcelShowsEachContractWithItsPropertyTenantAndKind()
+        Using f = Glavna()
+            RealObjekat(f, "1", "Poslovni centar")
+            RealObjekat(f, "2", "Stambena zgrada")
+            Dim v = Otvori(Of VrstaDjelatnostiForm)(f, f.rpREAL, f.realVrsteDjelatnosti)
+            Klik(v.btnNovi)
+            CType(v.GCUredi.DataSource, DataTable).Rows(0)(1) = "Trgovina"
+            Klik(v.btnSnimi)
+            v.Close()
+            Dim u = Otvori(Of RealUgovoriForm)(f, f.rpREAL, f.realUgovori)
+            Dim djelatnost = CType(u.cboVrstaDjelatnosti.Properties.DataSource, DataTable).Rows(0)("VD_ID")
+            For Each par In {({"1", "U-1", "K1"}), ({"2", "U-2", "K2"})}
+                u.GWObjekti.FocusedRowHandle = Redovi(u.GWObjekti).FindIndex(Function(r) CStr(r("OB_ID")) = par(0))
+                Klik(u.btnNovi)
+                u.txtBroj.Text = par(1)
+                u.deDatum.EditValue = Today
+                u.deDatumPocetka.EditValue = Today
+                u.txtPartner.Text = par(2)
+                GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(u.txtPartner, New Object() {EventArgs.Empty})
+                u.cboVrstaDjelatnosti.EditValue = djelatnost
+                u.cboVrstaFakturisanja.EditValue = 0S
+                u.cboStatus.EditValue = 1S
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(u.btnPrintaj)))
+            Next
+            u.Close()
+            Dim s = Otvori(Of RealReportForm)(f, f.rpREAL, f.btnRealExcel)
+            Dim t = CType(s.PivotGrid.DataSource, DataTable)
+            Assert.Equal({"Poslovni centar U-1 Kupac d.o.o. Trgovina", "Stambena zgrada U-2 Prevoz d.o.o. Trgovina"},
+                         t.Rows.Cast(Of DataRow)().Select(Function(r) String.Join(" ", r("OBJEKAT"), r("UGOVOR"), r("ZAKUPAC"), r("VRSTADJELATNOSTI"))).OrderBy(Function(x) x).ToArray())
+            s.Close()
+        End Using
+    End Sub
+
 End Class
