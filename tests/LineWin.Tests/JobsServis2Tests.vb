@@ -315,4 +315,22 @@ Public Class JobsServis2Tests
         End Using
     End Sub
 
+
+    ' The partner reports of the leases (btnRealIzvjestajKupci / btnRealIzvjestajiDobavljaci): both open the one screen, the
+    ' item's parameter picks the report (caption, and the server's operation Statistika_Kup / Statistika_Dob); the second
+    ' click closes the first report and shows the screen anew with its own parameter.
+    <Fact>
+    Public Sub RealPivotPartnerOpensTheCustomersAndTheSuppliersReport()
+        Using f = Glavna()
+            Dim k = Otvori(Of RealPivotPartnerForm)(f, f.rpREAL, f.btnRealIzvjestajKupci)
+            Assert.Equal("Kupci", k.MyPosiljalc)
+            Assert.Equal("Kupci", k.Text)
+            Dim d = Otvori(Of RealPivotPartnerForm)(f, f.rpREAL, f.btnRealIzvjestajiDobavljaci)
+            Assert.True(k.IsDisposed)
+            Assert.Equal("Dobavljaci", d.MyPosiljalc)
+            Assert.Equal("Dobavljaci", d.Text)
+            d.Close()
+        End Using
+    End Sub
+
 End Class
