@@ -318,10 +318,12 @@ Partial Public Class Store
                     End If
                     Dim k = st.Clone()
                     For Each r As DataRow In st.Rows
-                        If If(op.Name = "Nalozi_LoadSta", CInt(r("SES_ID")) = id, CInt(r("SEZ_ID")) = CInt(ulaz("ZagID"))) Then k.ImportRow(r)
+                        If If(op.Name = "Nalozi_LoadSta", CInt(r("SES_ID")) = id, Not k.Columns.Contains("SEZ_ID") OrElse CInt(r("SEZ_ID")) = CInt(ulaz("ZagID"))) Then k.ImportRow(r)
                     Next
-                    If op.Name = "Nalozi_PopulateGrid_Sta" Then
-                        k.Columns.Add("ART_NAZIV") : k.Columns.Add("ART_JM") : k.Columns.Add("VRSTASERVISA")
+                    If op.Name = "Nalozi_PopulateGrid_Sta" AndAlso k.Columns.Contains("SES_VRSTASERVISAID") Then
+                        For Each c In {"ART_NAZIV", "ART_JM", "VRSTASERVISA"}
+                            If Not k.Columns.Contains(c) Then k.Columns.Add(c)
+                        Next
                         For Each r As DataRow In k.Rows
                             r("ART_NAZIV") = naziv(tablica("Artikli"), "ART_SIFRA", r("SES_SIFRA"), "ART_NAZIV")
                             r("ART_JM") = naziv(tablica("Artikli"), "ART_SIFRA", r("SES_SIFRA"), "ART_JM")
