@@ -10,7 +10,8 @@ Partial Public Class Store
 
     Private Shared ReadOnly StalnaOperacije As String() = {"PopulateGW_Stalna_Servisi", "Amortizacija_Stalna", "AmortizacijaDnevna_Stalna", "Rashod_Stalna", "Knjizi_Stalna", "BrisiNalog_Stalna", "BrisiStavku_Stalna", "PopulateGridPlociceSQL", "StalnaPlocice", "PopulateGridNaloga_Stalna", "StalnaRekapitulacija",
         "PopulateCBOGodinaSSInventura", "PopulateGRIDZagSSInventura", "PopulateGRIDStaSSInventura", "SS_INV_DajMiSljedeciBrojDokumenta", "SS_INV_DaLiInventuraSaOvimBrojemVecPostoji",
-        "SS_INV_SaveZag", "SS_INV_KreirajSveStavkeZaInventuru", "SS_INV_DeleteZag", "SS_INV_DeleteSta"}
+        "SS_INV_SaveZag", "SS_INV_KreirajSveStavkeZaInventuru", "SS_INV_DeleteZag", "SS_INV_DeleteSta",
+        "GK_SS_PocStanje_Byte", "Stalna_Izvjestaj5Polja", "KarticeIzvjestajBrziByte"}
 
     Private Shared Function SSIznos(r As DataRow, kolona As String) As Decimal
         Return If(r.Table.Columns.Contains(kolona) AndAlso Not IsDBNull(r(kolona)), CDec(r(kolona)), 0D)
@@ -96,6 +97,71 @@ Partial Public Class Store
                     Dim odgovor As New DataSet("DS_Reports1")
                     odgovor.Tables.Add(t)
                     Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
+                Case "GK_SS_PocStanje_Byte"
+                    ' The assets' opening state of a year (iVrsta 5; the ledger's own is Knjiga.vb's): each asset's posted
+                    ' lines of the earlier years, its debit, credit and balance.
+                    If CInt(ulaz("iVrsta")) <> 5 Then Return Nothing
+                    Dim godina = CInt(Val(ulaz("xGodina")))
+                    Dim t As New DataTable("PocetnoStanje")
+                    t.Columns.Add("SIFRA") : t.Columns.Add("NAZIV") : t.Columns.Add("DUGUJE", GetType(Decimal)) : t.Columns.Add("POTRAZUJE", GetType(Decimal)) : t.Columns.Add("SALDO", GetType(Decimal))
+                    For Each s In sredstva
+                        Dim sifra = Convert.ToString(s("SS_SIFRA"))
+                        Dim njegove = linije.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("SSM_SIFRA")) = sifra AndAlso True.Equals(x("SSM_KNJIZENO")) AndAlso CDate(x("SSM_DATNALOG")).Year < godina).ToList()
+                        If njegove.Count = 0 Then Continue For
+                        Dim dug = njegove.Sum(Function(x) SSIznos(x, "SSM_DUGUJE")), pot = njegove.Sum(Function(x) SSIznos(x, "SSM_POTRAZUJE"))
+                        t.Rows.Add(sifra, s("SS_NAZIV"), dug, pot, dug - pot)
+                    Next
+                    Dim odgovor As New DataSet("Nalozi")
+                    odgovor.Tables.Add(t)
+                    Return New Dictionary(Of String, Object) From {{"", Zip.Spakuj(odgovor)}, {"sMessage", ""}}
+                Case "Stalna_Izvjestaj5Polja"
+                    ' The assets' lists on a day (ListReport5Grupa "StalnaListe"): each asset with posted lines by document
+                    ' date up to the day, F1 code, F2 name, F3 debit (purchase), F4 credit (written off), F5 balance, GRUPA its
+                    ' group's name (iVrsta 1, 4, 12: its cost centre's), and the group's accounts the report filters by.
+                    Dim naDan = CDate(ulaz("Datum")).Date
+                    Dim jedinice = SSRedovi(firma, "ObrJed")
+                    Dim t As New DataTable("DTFields5Group")
+                    For Each k In {"F1", "F2", "F3:Decimal", "F4:Decimal", "F5:Decimal", "GRUPA", "NG_KONTO", "NG_KONTOAM", "NG_KONTOISP", "NG_KONTORAS"}
+                        Dim d = k.Split(":"c)
+                        t.Columns.Add(d(0), If(d.Length > 1, GetType(Decimal), GetType(String)))
+                    Next
+                    For Each s In sredstva
+                        Dim sifra = Convert.ToString(s("SS_SIFRA"))
+                        Dim njegove = linije.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("SSM_SIFRA")) = sifra AndAlso True.Equals(x("SSM_KNJIZENO")) AndAlso Not IsDBNull(x("SSM_DATDOK")) AndAlso CDate(x("SSM_DATDOK")).Date <= naDan).ToList()
+                        If njegove.Count = 0 Then Continue For
+                        Dim dug = njegove.Sum(Function(x) SSIznos(x, "SSM_DUGUJE")), pot = njegove.Sum(Function(x) SSIznos(x, "SSM_POTRAZUJE"))
+                        Dim g = grupa(sifra)
+                        Dim oj = jedinice.FirstOrDefault(Function(j) Convert.ToString(j("OJ_ID")) = Convert.ToString(s("SS_OBRJED")))
+                        Dim grupaNaziv = If({1, 4, 12}.Contains(CInt(ulaz("iVrsta"))), If(oj Is Nothing, DBNull.Value, oj("OJ_NAZIV")), If(g Is Nothing, DBNull.Value, g("NG_NAZIV")))
+                        t.Rows.Add(sifra, s("SS_NAZIV"), dug, pot, dug - pot, grupaNaziv, If(g Is Nothing, DBNull.Value, g("NG_KONTO")), If(g Is Nothing, DBNull.Value, g("NG_KONTOAM")), If(g Is Nothing, DBNull.Value, g("NG_KONTOISP")), If(g Is Nothing, DBNull.Value, g("NG_KONTORAS")))
+                    Next
+                    Dim odgovor As New DataSet("DS_Reports1")
+                    odgovor.Tables.Add(t)
+                    Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
+                Case "KarticeIzvjestajBrziByte"
+                    ' The assets' cards (report KarticeStalna; the ledger's cards are Knjiga.vb's): each asset's posted lines up
+                    ' to the period's end by order date, those before it in one opening row (ID 0). The chosen assets come
+                    ' encrypted: the stand-in decodes nothing and gives all.
+                    If Convert.ToString(ulaz("nazivIzvjestaja")) <> "KarticeStalna" Then Return Nothing
+                    Dim od = CDate(ulaz("OdDatuma")).Date, doDat = CDate(ulaz("DoDatuma")).Date
+                    Dim t = NovaKartica()
+                    For Each r In linije.Rows.Cast(Of DataRow)().Where(Function(x) True.Equals(x("SSM_KNJIZENO")) AndAlso CDate(x("SSM_DATNALOG")).Date <= doDat AndAlso (Not CBool(ulaz("SamoTekuciPeriod")) OrElse CDate(x("SSM_DATNALOG")).Date >= od)).OrderBy(Function(x) CDate(x("SSM_DATNALOG")))
+                        Dim sifra = Convert.ToString(r("SSM_SIFRA"))
+                        Dim s = sredstva.FirstOrDefault(Function(x) Convert.ToString(x("SS_SIFRA")) = sifra)
+                        Dim naziv = sifra & " - " & If(s Is Nothing, "", Convert.ToString(s("SS_NAZIV")))
+                        Dim dug = SSIznos(r, "SSM_DUGUJE"), pot = SSIznos(r, "SSM_POTRAZUJE")
+                        Dim pocetni = t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) CStr(x("SIFRA")) = sifra AndAlso CInt(x("ID")) = 0)
+                        If CDate(r("SSM_DATNALOG")).Date >= od Then
+                            t.Rows.Add(r("SSM_ID"), 0, sifra, naziv, "", r("SSM_VN"), r("SSM_NALOG"), r("SSM_DATNALOG"), r("SSM_DOK"), r("SSM_DATDOK"), DBNull.Value, r("SSM_OPIS"), If(s Is Nothing, "", Convert.ToString(s("SS_OBRJED"))), dug, pot, dug - pot)
+                        ElseIf pocetni Is Nothing Then
+                            t.Rows.Add(0, 0, sifra, naziv, "", "", "", od, "", od, DBNull.Value, "Pocetno stanje", "", dug, pot, dug - pot)
+                        Else
+                            pocetni("DUG") = CDec(pocetni("DUG")) + dug : pocetni("POT") = CDec(pocetni("POT")) + pot : pocetni("SAL") = CDec(pocetni("DUG")) - CDec(pocetni("POT"))
+                        End If
+                    Next
+                    Dim odgovor As New DataSet("Izvjestaji1")
+                    odgovor.Tables.Add(t)
+                    Return New Dictionary(Of String, Object) From {{"", Napravi(op.ReturnType, "Result", odgovor, VrstaOperacije.Citanje, Nothing)}}
                 Case "PopulateGridNaloga_Stalna"
                     ' The posted orders of the period's year (Period: " AND YEAR(GKM_DATNALOG) = 2026"), with their kind's name.
                     Dim godina = CInt(Val(Text.RegularExpressions.Regex.Match(Convert.ToString(ulaz("Period")), "\d{4}").Value))

@@ -1,0 +1,233 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports LineWin
+
+' More of the fixed-assets page's jobs as the program runs them: the assets' opening state of a year and the assets'
+' lists on a day, both computed by the stand-in cloud server from the journal's posted lines. The assets, their group
+' and the purchase order are made first through the program's own saves (code lists, SSSingleForm), as in
+' JobsStalnaTests.
+Public Class JobsStalna2Tests
+    Implements IDisposable
+
+    Private ReadOnly server As CloudServer.Server
+
+    Public Sub New()
+        Prijavi()
+        server = StandInServer()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        server.Stop()
+    End Sub
+
+    ''' <summary>Runs a form's Load, which a shown main window's MDI child gets (the test's main window stays hidden).</summary>
+    Private Shared Function Ucitaj(Of T As Form)(ByVal forma As T) As T
+        GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(forma, New Object() {EventArgs.Empty})
+        Return forma
+    End Function
+
+    Private Shared Function Pokreni(Of T As Form)(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As T
+        Return Ucitaj(Otvori(Of T)(f, strana, komanda))
+    End Function
+
+    Private Shared Sub NapustiPolje(ByVal c As Control)
+        GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Runs the call; each modal window it opens is answered with the given button (a KnjizenjeGKForm is handed to the action) and counted.</summary>
+    Private Shared Function Odgovori(ByVal odgovor As DialogResult, ByVal poziv As Action, Optional ByVal radnja As Action(Of KnjizenjeGKForm) = Nothing) As Integer
+        Dim broj As Integer = 0
+        Dim odgovoreni As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim f = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal AndAlso Not odgovoreni.Contains(x))
+                                   If f Is Nothing Then Exit Sub
+                                   odgovoreni.Add(f)
+                                   broj += 1
+                                   If radnja IsNot Nothing AndAlso TypeOf f Is KnjizenjeGKForm Then radnja(CType(f, KnjizenjeGKForm)) : Exit Sub
+                                   Dim dugme = Dugmad(f).FirstOrDefault(Function(b) b.DialogResult = odgovor OrElse b.Text.Replace("&", "") = odgovor.ToString())
+                                   If dugme Is Nothing Then f.Close() Else dugme.PerformClick()
+                               End Sub
+            t.Start()
+            poziv()
+            t.Stop()
+        End Using
+        Return broj
+    End Function
+
+    Private Shared Iterator Function Dugmad(ByVal c As Control) As IEnumerable(Of Button)
+        For Each d As Control In c.Controls
+            If TypeOf d Is Button Then Yield CType(d, Button)
+            For Each b In Dugmad(d)
+                Yield b
+            Next
+        Next
+    End Function
+
+    ''' <summary>The group N1 (20 % a year; accounts 0230 asset, 0239 value correction, 5400 depreciation, 5700 write-off)
+    ''' and the assets 100, 101 of it, through the code lists' own saves.</summary>
+    Private Shared Sub Sredstva()
+        classNomGrupe.QueueNomGrupe(1)
+        Dim g = classNomGrupe.cacheNomGrupe.NewRow()
+        g("NG_GRUPA") = "N1" : g("NG_NAZIV") = "Racunari" : g("NG_KONTO") = "0230" : g("NG_KONTOISP") = "0239" : g("NG_KONTOAM") = "5400"
+        g("NG_KONTORAS") = "5700" : g("NG_POSTOTAK") = 20D : g("NG_Aktivno") = True
+        classNomGrupe.Snimi(True, g)
+        classSSSifrarnik.QueueStalna(1)
+        For Each s In {({"100", "Laptop"}), ({"101", "Printer"})}
+            Dim r = classSSSifrarnik.cacheStalna.NewRow()
+            r("SS_SIFRA") = s(0) : r("SS_NAZIV") = s(1) : r("SS_NOMGRUPA") = "N1" : r("SS_DATUMNAB") = New Date(Today.Year, 1, 1)
+            classSSSifrarnik.Snimi(True, r)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The group and assets (Sredstva), then the purchase order 40-000001 (100 debit 1200, 101 debit 600) through the
+    ''' journal's own entry screen. Gives the journal, open.
+    ''' </summary>
+    Private Shared Function Nabavka(ByVal f As MainForm) As SSDnevniForm
+        Sredstva()
+        classVrsteNaloga.QueueVrsteNaloga(1)
+        If classVrsteNaloga.cacheVrsteNaloga.Select("VN = '40'").Length = 0 Then
+            Dim vn = classVrsteNaloga.cacheVrsteNaloga.NewRow()
+            vn("VN") = "40" : vn("VN_NAZIV") = "Stalna sredstva" : vn("VN_Aktivno") = 1
+            classVrsteNaloga.Snimi(True, vn)
+        End If
+        classSSDnevni.cachoSSMaster_CreateStructure()
+        Dim d = Pokreni(Of SSDnevniForm)(f, f.rpSiS, f.SSUnosPodataka)
+        Klik(d.btnNovi)
+        Dim e = Ucitaj(f.MdiChildren.OfType(Of SSSingleForm)().Single())
+        e.LookUpVN.EditValue = "40"
+        NapustiPolje(e.LookUpVN)
+        For Each stavka In {({"100", "1200"}), ({"101", "600"})}
+            e.txtSifra.Text = stavka(0)
+            e.txtDokument.Text = "UF-12"
+            e.deDatumDok.EditValue = New Date(Today.Year, 1, 1)
+            e.txtOpisKnjizenja.Text = "Nabavka opreme"
+            e.ceDuguje.EditValue = CDec(stavka(1))
+            Assert.Equal(0, Odgovori(DialogResult.OK, Sub() Klik(e.btnSnimi)))
+            Assert.True(SacekajDok(Function() d.GView.RowCount > 0 AndAlso Enumerable.Range(0, d.GView.RowCount).All(Function(i) CInt(d.GView.GetRowCellValue(i, d.colSSM_ID)) > 0)))
+        Next
+        e.Close()
+        Assert.True(SacekajDok(Function() d.GView.RowCount = 2))
+        Return d
+    End Function
+
+    ''' <summary>The order of the tree whose kind is given, focused; its lines (debit or credit) by asset code.</summary>
+    Private Shared Function Nalog(ByVal d As SSDnevniForm, ByVal vn As String, ByVal kolona As Object) As Dictionary(Of String, Decimal)
+        Dim red = d.GViewTree.LocateByValue(0, d.collSSM_VN, vn)
+        Assert.True(red >= 0, vn)
+        d.GViewTree.ClearSelection()
+        d.GViewTree.SelectRow(red)
+        d.GViewTree.FocusedRowHandle = red
+        d.PopulateGrid()
+        Return Enumerable.Range(0, d.GView.RowCount).ToDictionary(Function(i) CStr(d.GView.GetRowCellValue(i, d.colSSM_SIFRA)), Function(i) CDec(d.GView.GetRowCellValue(i, kolona)))
+    End Function
+
+    ''' <summary>The purchase order 40-000001 (100 debit 1200, 101 debit 600) made and posted through the journal's btnKnjizi.</summary>
+    Private Shared Sub ProknjizenaNabavka(ByVal f As MainForm)
+        Dim d = Nabavka(f)
+        Nalog(d, "40", d.colSSM_DUGUJE)
+        Assert.Equal(1, Odgovori(DialogResult.OK, Sub() Klik(d.btnKnjizi), Sub(k) Klik(k.btnKnjizi)))
+        d.Close()
+    End Sub
+
+    ''' <summary>Clicks the command and closes the preview window it opened (the only window it adds).</summary>
+    Private Shared Sub Pregled(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object)
+        Dim prije = Application.OpenForms.Count
+        KlikniMeni(f, strana, komanda)
+        Assert.Equal(prije + 1, Application.OpenForms.Count)
+        Application.OpenForms.Cast(Of Form)().Last().Close()
+    End Sub
+
+    <Fact>
+    Public Sub OpeningStateOfTheNextYearGivesEachAssetsPostedBalance()
+        Dim godina = gUserGodina
+        Try
+            Using f As New MainForm
+                ProknjizenaNabavka(f)
+                ' This year's opening state holds nothing of this year's order.
+                Pregled(f, f.rpSiS, f.btnSSPocetnoStanje)
+                Using r As New GKNaloziReport(CStr(Today.Year), -5)
+                    Assert.Equal(0, CType(r.DataSource, DataTable).Rows.Count)
+                End Using
+                ' The next year (the user's working year switched): the order's assets open it.
+                gUserGodina = CShort(Today.Year + 1)
+                Pregled(f, f.rpSiS, f.btnSSPocetnoStanje)
+            End Using
+            Using r As New GKNaloziReport(CStr(Today.Year + 1), -5)
+                Dim redovi = CType(r.DataSource, DataTable).Rows.Cast(Of DataRow)().ToDictionary(Function(x) CStr(x("SIFRA")))
+                Assert.Equal({"100", "101"}, redovi.Keys.OrderBy(Function(x) x).ToArray())
+                Assert.Equal({1200D, 0D, 1200D}, {"DUGUJE", "POTRAZUJE", "SALDO"}.Select(Function(k) CDec(redovi("100")(k))).ToArray())
+                Assert.Equal({600D, 0D, 600D}, {"DUGUJE", "POTRAZUJE", "SALDO"}.Select(Function(k) CDec(redovi("101")(k))).ToArray())
+                Assert.Equal("Printer", CStr(redovi("101")("NAZIV")))
+            End Using
+        Finally
+            gUserGodina = godina
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AssetListsOnADayGiveTheAssetsValuesByGroupAndFilterByAccount()
+        Using f As New MainForm
+            ProknjizenaNabavka(f)
+            Dim u = Pokreni(Of SSUpitnaPopisiForm)(f, f.rpSiS, f.btnSSPopisi)
+            ' By groups, on the last day of the year: the preview.
+            u.RadioGrupa.EditValue = CByte(0)
+            u.deDatum.EditValue = New Date(Today.Year, 12, 31)
+            Dim prije = Application.OpenForms.Count
+            Klik(u.btnPrint)
+            Assert.Equal(prije + 1, Application.OpenForms.Count)
+            Application.OpenForms.Cast(Of Form)().Last().Close()
+            u.Close()
+        End Using
+        ' By groups: both assets under Racunari, purchase, written off, balance.
+        Using r As New ListReport5Grupa("StalnaListe", 0, New Date(Today.Year, 12, 31), "")
+            Dim redovi = CType(r.DataSource, DataTable).Rows.Cast(Of DataRow)().ToDictionary(Function(x) CStr(x("F1")))
+            Assert.Equal({"100", "101"}, redovi.Keys.OrderBy(Function(x) x).ToArray())
+            Assert.Equal({1200D, 0D, 1200D}, {"F3", "F4", "F5"}.Select(Function(k) CDec(redovi("100")(k))).ToArray())
+            Assert.All(redovi.Values, Sub(x) Assert.Equal("Racunari", CStr(x("GRUPA"))))
+        End Using
+        ' Before the purchase's document date nothing is listed.
+        Using r As New ListReport5Grupa("StalnaListe", 0, New Date(Today.Year - 1, 12, 31), "")
+            Assert.Equal(0, CType(r.DataSource, DataTable).Rows.Count)
+        End Using
+        ' By the purchase account: 0230 keeps both, another account none.
+        Using r As New ListReport5Grupa("StalnaListe", 7, New Date(Today.Year, 12, 31), "0230")
+            Assert.Equal(2, CType(r.DataSource, DataTable).Rows.Count)
+        End Using
+        Using r As New ListReport5Grupa("StalnaListe", 7, New Date(Today.Year, 12, 31), "0240")
+            Assert.Equal(0, CType(r.DataSource, DataTable).Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AssetCardsGiveEachAssetsPostedLinesAndTheOpeningRowBeforeThePeriod()
+        Using f As New MainForm
+            ProknjizenaNabavka(f)
+            Dim k = Pokreni(Of GKUpitnaSaldoKonta)(f, f.rpSiS, f.btnSSKartice)
+            Assert.Equal("Kartice stalnih sredstava", k.Text)
+            ' This year, in detail: each asset's purchase line; the preview.
+            k.deOdDatum.EditValue = New Date(Today.Year, 1, 1)
+            k.deDoDatum.EditValue = New Date(Today.Year, 12, 31)
+            Dim prije = Application.OpenForms.Count
+            Klik(k.btnPrintaj)
+            Assert.Equal(prije + 1, Application.OpenForms.Count)
+            Application.OpenForms.Cast(Of Form)().Last().Close()
+            Using r = k.NapraviIzvjestaj()
+                Dim redovi = CType(r.DataSource, DataTable).Rows.Cast(Of DataRow)().ToList()
+                Assert.Equal({"100|40|1200", "101|40|600"}, redovi.Select(Function(x) CStr(x("SIFRA")) & "|" & CStr(x("VN")) & "|" & CDec(x("DUG")).ToString("0")).OrderBy(Function(x) x))
+                Assert.Equal("101 - Printer", CStr(redovi.Single(Function(x) CStr(x("SIFRA")) = "101")("GRUPA")))
+            End Using
+            ' The next year: the lines before it make each asset's opening row.
+            k.deOdDatum.EditValue = New Date(Today.Year + 1, 1, 1)
+            k.deDoDatum.EditValue = New Date(Today.Year + 1, 12, 31)
+            Using r = k.NapraviIzvjestaj()
+                Dim redovi = CType(r.DataSource, DataTable).Rows.Cast(Of DataRow)().ToList()
+                Assert.All(redovi, Sub(x) Assert.Equal(0, CInt(x("ID"))))
+                Assert.Equal({"100|1200", "101|600"}, redovi.Select(Function(x) CStr(x("SIFRA")) & "|" & CDec(x("SAL")).ToString("0")).OrderBy(Function(x) x))
+            End Using
+            k.Close()
+        End Using
+    End Sub
+
+End Class
