@@ -26,6 +26,7 @@ Partial Public Class Store
     ''' <summary>The answer of one of StalnaOperacije; Nothing for any other operation.</summary>
     Private Function StalnaSredstva(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
         If op.Name = "VOL_PopulateGridSta" Then VolonterskeStavke(firma, ulaz) : Return Nothing
+        If op.Contract = "ICloudSifrarnici" AndAlso {"PopulateGrid_Reversi", "Snimi_Revers", "Print_Reversi"}.Contains(op.Name) AndAlso {"5", "Stalna", ""}.Contains(Convert.ToString(ulaz("MyPosiljalac"))) Then Return SSReversi(op, firma, ulaz)
         If Not StalnaOperacije.Contains(op.Name) OrElse (op.Contract <> "ICloudGK" AndAlso Not op.Name.StartsWith("SS_INV_")) Then Return Nothing
         ' The recapitulation names its company FrimaID.
         If ulaz.ContainsKey("FrimaID") Then firma = Convert.ToString(ulaz("FrimaID"))
@@ -375,5 +376,60 @@ Partial Public Class Store
             Next
         End SyncLock
     End Sub
+
+    ''' <summary>
+    ''' The assets' lending (ReversiSitniForm of the fixed assets, MyPosiljalac 5): the list is each kept asset with its lending
+    ''' (SS_REV, SS_REV_PARTNER the borrowing worker, SS_REV_DATUM, SS_REV_NAPOMENA; not lent until saved); Snimi_Revers (its only
+    ''' caller sends no sender) keeps the rows sent by asset code (family SSReversi); Print_Reversi gives the lent asset's receipt (table Revers).
+    ''' </summary>
+    Private Function SSReversi(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        SyncLock _lock
+            Dim ds = Kept(firma, "SSReversi", True)
+            If ds.Tables.Count = 0 Then
+                Dim k = ds.Tables.Add("tblSSReversi")
+                k.Columns.Add("SS_SIFRA") : k.Columns.Add("SS_REV", GetType(Boolean)) : k.Columns.Add("SS_REV_PARTNER") : k.Columns.Add("SS_REV_DATUM", GetType(Date)) : k.Columns.Add("SS_REV_NAPOMENA")
+            End If
+            Dim posudbe = ds.Tables(0)
+            Dim posudba = Function(sifra As String) posudbe.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("SS_SIFRA")) = sifra)
+            Select Case op.Name
+                Case "Snimi_Revers"
+                    For Each r As DataRow In CType(ulaz("DS"), DataSet).Tables(0).Rows
+                        Dim p = posudba(Convert.ToString(r("SS_SIFRA")))
+                        If p Is Nothing Then p = posudbe.Rows.Add(r("SS_SIFRA"))
+                        For Each c In {"SS_REV", "SS_REV_PARTNER", "SS_REV_DATUM", "SS_REV_NAPOMENA"}
+                            p(c) = r(c)
+                        Next
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", True}, {"sMessage", ""}}
+                Case "PopulateGrid_Reversi"
+                    Dim t = posudbe.Clone()
+                    t.TableName = "Reversi"
+                    t.Columns.Add("SS_NAZIV")
+                    For Each s In SSRedovi(firma, "Stalna")
+                        Dim p = posudba(Convert.ToString(s("SS_SIFRA")))
+                        t.Rows.Add(s("SS_SIFRA"), If(p Is Nothing, False, p("SS_REV")), If(p Is Nothing, "", p("SS_REV_PARTNER")), If(p Is Nothing, DBNull.Value, p("SS_REV_DATUM")), If(p Is Nothing, "", p("SS_REV_NAPOMENA")), s("SS_NAZIV"))
+                    Next
+                    Dim odgovor As New DataSet("Reversi")
+                    odgovor.Tables.Add(t)
+                    Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
+                Case Else
+                    ' The receipt of a lent asset: its code and name, the worker (name from the partners), date and note.
+                    Dim t As New DataTable("Revers")
+                    For Each k In {"Broj", "Datum:Date", "Sifra", "Naziv", "Zaposleni", "Napomena"}
+                        t.Columns.Add(k.Split(":"c)(0), If(k.EndsWith(":Date"), GetType(Date), GetType(String)))
+                    Next
+                    Dim sifra = Convert.ToString(ulaz("zaSifru"))
+                    Dim p = posudba(sifra)
+                    Dim s = SSRedovi(firma, "Stalna").FirstOrDefault(Function(x) Convert.ToString(x("SS_SIFRA")) = sifra)
+                    If p IsNot Nothing AndAlso True.Equals(p("SS_REV")) AndAlso s IsNot Nothing Then
+                        Dim radnik = SSRedovi(firma, "Partneri").FirstOrDefault(Function(x) Convert.ToString(x("P_SIFRA")) = Convert.ToString(p("SS_REV_PARTNER")))
+                        t.Rows.Add(DBNull.Value, p("SS_REV_DATUM"), sifra, s("SS_NAZIV"), If(radnik Is Nothing, p("SS_REV_PARTNER"), radnik("P_NAZIV")), p("SS_REV_NAPOMENA"))
+                    End If
+                    Dim odgovor As New DataSet("Revers")
+                    odgovor.Tables.Add(t)
+                    Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
+            End Select
+        End SyncLock
+    End Function
 
 End Class

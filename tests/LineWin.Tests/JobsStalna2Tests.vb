@@ -17,6 +17,7 @@ Public Class JobsStalna2Tests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        SacekajUcitavanja()
         server.Stop()
     End Sub
 
@@ -227,6 +228,90 @@ Public Class JobsStalna2Tests
                 Assert.Equal({"100|1200", "101|600"}, redovi.Select(Function(x) CStr(x("SIFRA")) & "|" & CDec(x("SAL")).ToString("0")).OrderBy(Function(x) x))
             End Using
             k.Close()
+        End Using
+    End Sub
+
+    ''' <summary>Waits until the pool threads the main window's start began (code lists, prices) are done.</summary>
+    Private Shared Sub SacekajUcitavanja()
+        Dim najvise, io, slobodno As Integer
+        Threading.ThreadPool.GetMaxThreads(najvise, io)
+        Sacekaj(5)
+        SacekajDok(Function()
+                       Threading.ThreadPool.GetAvailableThreads(slobodno, io)
+                       Return najvise - slobodno <= 1
+                   End Function)
+    End Sub
+
+    ''' <summary>The main window as the program starts it for the signed-in user, shown (an edit panel of its screens is then Visible).</summary>
+    Private Shared Function Glavna() As MainForm
+        gAutoLoginKorisnik = "admin"
+        gAutoLoginPassword = "admin123"
+        Dim f As New MainForm
+        ZatvoriPoruke(Sub() f.Show())
+        SacekajUcitavanja()
+        Return f
+    End Function
+
+    ''' <summary>A worker (partner type 256) saved through the partner list's own service-client save and read back into the cache.</summary>
+    Private Shared Sub Radnik(ByVal sifra As String, ByVal naziv As String)
+        classPartneri.QueuePartneri(1)
+        Dim p = classPartneri.cachePartneri.NewRow
+        p("P_SIFRA") = sifra : p("P_NAZIV") = naziv : p("P_TIP") = 256 : p("P_Aktivno") = 1
+        Dim cp As New classPartneri()
+        cp.SnimiAsync(True, p)
+        Assert.True(SacekajDok(Function()
+                                   classPartneri.QueuePartneri(1)
+                                   Return classPartneri.cachePartneri.Rows.Find(sifra) IsNot Nothing
+                               End Function))
+    End Sub
+
+    <Fact>
+    Public Sub AssetLendingIsSavedForAWorkerReadBackAndItsReceiptPrinted()
+        Radnik("W1", "Ana Anic")
+        Sredstva()
+        Assert.True(SacekajDok(Function() classSSSifrarnik.PopulateGridPlociceSQL().Rows.Count = 2))
+        ' A shown main window: the screen saves only while its edit tab is Visible.
+        Using f = Glavna()
+            Dim r = Otvori(Of ReversiSitniForm)(f, f.rpSiS, f.SSReversi)
+            Assert.Equal(5, r.MyPosiljalac)
+            Assert.True(SacekajDok(Function() r.GView.RowCount = 2))
+            Assert.All({0, 1}, Sub(i) Assert.False(CBool(r.GView.GetRowCellValue(i, r.colSS_REV))))
+            ' The printer lent to W1; first the mistake: the code emptied.
+            r.GView.FocusedRowHandle = r.GView.LocateByValue(0, r.colSS_SIFRA, "101")
+            Klik(r.btnIzmjeni)
+            Assert.True(r.xTC.Visible)
+            Assert.Equal("Printer", r.txtSS_OPIS.Text)
+            r.txtSS_SIFRA.Text = ""
+            Assert.Equal(1, Odgovori(DialogResult.OK, Sub() Klik(r.btnPrint)))
+            r.txtSS_SIFRA.Text = "101"
+            r.cbRevers.Checked = True
+            r.txtZaposleni.Text = "W1"
+            r.deRevDatum.EditValue = New Date(Today.Year, 3, 2)
+            r.txtNapomena.Text = "Terenski rad"
+            Assert.Equal(0, Odgovori(DialogResult.OK, Sub() Klik(r.btnPrint)))
+            Assert.False(r.xTC.Visible)
+            r.Close()
+            ' Reopened: the lending read back; its edit shows the worker's name; the receipt's preview.
+            r = Otvori(Of ReversiSitniForm)(f, f.rpSiS, f.SSReversi)
+            Assert.True(SacekajDok(Function() r.GView.RowCount = 2))
+            Dim red = r.GView.LocateByValue(0, r.colSS_SIFRA, "101")
+            Assert.True(CBool(r.GView.GetRowCellValue(red, r.colSS_REV)))
+            Assert.Equal("W1", CStr(r.GView.GetRowCellValue(red, r.colSS_REV_PARTNER)))
+            Assert.False(CBool(r.GView.GetRowCellValue(r.GView.LocateByValue(0, r.colSS_SIFRA, "100"), r.colSS_REV)))
+            r.GView.FocusedRowHandle = red
+            Klik(r.btnIzmjeni)
+            Assert.Equal("Ana Anic", r.lbnZaposleni.Text)
+            Assert.Equal(New Date(Today.Year, 3, 2), CDate(r.deRevDatum.EditValue))
+            Klik(r.btnIzlaz)
+            Dim prije = Application.OpenForms.Count
+            Klik(r.btnPrint)
+            Assert.Equal(prije + 1, Application.OpenForms.Count)
+            Application.OpenForms.Cast(Of Form)().Last().Close()
+            r.Close()
+        End Using
+        Using p As New ReversReport("101", 5)
+            Dim revers = p.SisReportsDS1.Tables("Revers").Rows.Cast(Of DataRow)().Single()
+            Assert.Equal({"101", "Printer", "Ana Anic", "Terenski rad"}, {"Sifra", "Naziv", "Zaposleni", "Napomena"}.Select(Function(k) CStr(revers(k))))
         End Using
     End Sub
 
