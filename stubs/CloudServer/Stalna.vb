@@ -11,7 +11,7 @@ Partial Public Class Store
     Private Shared ReadOnly StalnaOperacije As String() = {"PopulateGW_Stalna_Servisi", "Amortizacija_Stalna", "AmortizacijaDnevna_Stalna", "Rashod_Stalna", "Knjizi_Stalna", "BrisiNalog_Stalna", "BrisiStavku_Stalna", "PopulateGridPlociceSQL", "StalnaPlocice", "PopulateGridNaloga_Stalna", "StalnaRekapitulacija",
         "PopulateCBOGodinaSSInventura", "PopulateGRIDZagSSInventura", "PopulateGRIDStaSSInventura", "SS_INV_DajMiSljedeciBrojDokumenta", "SS_INV_DaLiInventuraSaOvimBrojemVecPostoji",
         "SS_INV_SaveZag", "SS_INV_KreirajSveStavkeZaInventuru", "SS_INV_DeleteZag", "SS_INV_DeleteSta",
-        "GK_SS_PocStanje_Byte", "Stalna_Izvjestaj5Polja", "KarticeIzvjestajBrziByte"}
+        "GK_SS_PocStanje_Byte", "Stalna_Izvjestaj5Polja", "KarticeIzvjestajBrziByte", "SS_INV_SaveSta", "SS_INV_Knjizi"}
 
     Private Shared Function SSIznos(r As DataRow, kolona As String) As Decimal
         Return If(r.Table.Columns.Contains(kolona) AndAlso Not IsDBNull(r(kolona)), CDec(r(kolona)), 0D)
@@ -69,7 +69,8 @@ Partial Public Class Store
                     odgovor.Tables.Add(t)
                     Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
                 Case "PopulateCBOGodinaSSInventura", "PopulateGRIDZagSSInventura", "PopulateGRIDStaSSInventura", "SS_INV_DajMiSljedeciBrojDokumenta",
-                     "SS_INV_DaLiInventuraSaOvimBrojemVecPostoji", "SS_INV_SaveZag", "SS_INV_KreirajSveStavkeZaInventuru", "SS_INV_DeleteZag", "SS_INV_DeleteSta"
+                     "SS_INV_DaLiInventuraSaOvimBrojemVecPostoji", "SS_INV_SaveZag", "SS_INV_KreirajSveStavkeZaInventuru", "SS_INV_DeleteZag", "SS_INV_DeleteSta",
+                     "SS_INV_SaveSta", "SS_INV_Knjizi"
                     Return Inventura(op, firma, ulaz, sredstva, linije)
                 Case "StalnaRekapitulacija"
                     ' Each asset's posted lines by document date (isDatNalog 1: by order date): before the period (POC), in it
@@ -336,9 +337,44 @@ Partial Public Class Store
                     If njegove.Count > 0 AndAlso njegove.Sum(Function(x) SSIznos(x, "SSM_DUGUJE") - SSIznos(x, "SSM_POTRAZUJE")) <= 0 Then Continue For
                     If sta.Select("IZ_ID = " & zagId & " AND IS_SIFRA = '" & sifra.Replace("'", "''") & "'").Length > 0 Then Continue For
                     id += 1
-                    sta.Rows.Add(id, zagId, sifra, 0S, DBNull.Value, s("SS_OBRJED"), 0S)
+                    ' No note, and the asset's cost centre or none, as empty texts (the item's edit reads them into strings).
+                    sta.Rows.Add(id, zagId, sifra, 0S, "", Convert.ToString(s("SS_OBRJED")), 0S)
                 Next
                 Return New Dictionary(Of String, Object) From {{"sMessage", ""}}
+            Case "SS_INV_SaveSta"
+                ' An item of a header, new (-1) or by its id: asset, status (0 unchecked, 1 checked, 2 proposed for write-off), note, cost centre, write-off 1/0.
+                Dim id = CInt(ulaz("StaID_Minus1New"))
+                Dim r = sta.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) CInt(x("IS_ID")) = id)
+                If r Is Nothing Then
+                    id = sta.Rows.Cast(Of DataRow)().Select(Function(x) CInt(x("IS_ID"))).DefaultIfEmpty(0).Max() + 1
+                    r = sta.Rows.Add(id, ulaz("ZagID"))
+                End If
+                r("IS_SIFRA") = ulaz("Sifra") : r("IS_STATUS") = ulaz("Status") : r("IS_NAPOMENA") = ulaz("Napomena") : r("IS_OBRJED") = ulaz("ObrJed") : r("IS_RASHOD") = ulaz("Rashod")
+                Return New Dictionary(Of String, Object) From {{"", id}}
+            Case "SS_INV_Knjizi"
+                ' The posting of a header: its items marked for write-off go to a new write-off order RASS of the header's
+                ' date, each crediting what is left of the asset (as Rashod_Stalna); the header is posted. Gives the order's number.
+                Dim z = zag.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) CInt(x("IZ_ID")) = CInt(ulaz("ZagID")))
+                If z Is Nothing OrElse True.Equals(z("IZ_KNJIZENO")) Then Return New Dictionary(Of String, Object) From {{"", "ERROR: no unposted inventory " & Convert.ToString(ulaz("ZagID"))}}
+                Dim datum = CDate(z("IZ_DATDOK")).Date
+                Dim nalog = (linije.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("SSM_VN")) = "RASS" AndAlso CDate(x("SSM_DATNALOG")).Year = datum.Year).Select(Function(x) CInt(Val(x("SSM_NALOG")))).DefaultIfEmpty(0).Max() + 1).ToString("000000")
+                Dim id = linije.Rows.Cast(Of DataRow)().Select(Function(x) SSIznos(x, "SSM_ID")).DefaultIfEmpty(0D).Max()
+                Dim grupe = SSRedovi(firma, "NomGrupe")
+                For Each st In sta.Rows.Cast(Of DataRow)().Where(Function(x) CInt(x("IZ_ID")) = CInt(z("IZ_ID")) AndAlso Not IsDBNull(x("IS_RASHOD")) AndAlso CInt(x("IS_RASHOD")) = 1)
+                    Dim sifra = Convert.ToString(st("IS_SIFRA"))
+                    Dim ostatak = linije.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("SSM_SIFRA")) = sifra).Sum(Function(x) SSIznos(x, "SSM_DUGUJE") - SSIznos(x, "SSM_POTRAZUJE"))
+                    If ostatak <= 0 Then Continue For
+                    Dim s = sredstva.FirstOrDefault(Function(x) Convert.ToString(x("SS_SIFRA")) = sifra)
+                    Dim g = If(s Is Nothing, Nothing, grupe.FirstOrDefault(Function(x) Convert.ToString(x("NG_GRUPA")) = Convert.ToString(s("SS_NOMGRUPA"))))
+                    id += 1
+                    Dim r = linije.NewRow()
+                    r("SSM_ID") = id : r("SSM_VN") = "RASS" : r("SSM_NALOG") = nalog : r("SSM_DATNALOG") = datum : r("SSM_GODINA") = datum.Year
+                    r("SSM_SIFRA") = sifra : r("SSM_DOK") = z("IZ_DOK") : r("SSM_DATDOK") = datum : r("SSM_PROTUKONTO") = If(g Is Nothing, DBNull.Value, g("NG_KONTORAS"))
+                    r("SSM_OPIS") = st("IS_NAPOMENA") : r("SSM_DUGUJE") = 0D : r("SSM_POTRAZUJE") = ostatak : r("SSM_SALDO") = -ostatak : r("SSM_KNJIZENO") = False
+                    linije.Rows.Add(r)
+                Next
+                z("IZ_KNJIZENO") = True
+                Return New Dictionary(Of String, Object) From {{"", If(linije.Select("SSM_VN = 'RASS' AND SSM_NALOG = '" & nalog & "'").Length = 0, "", nalog)}}
             Case "SS_INV_DeleteZag"
                 For Each r In sta.Rows.Cast(Of DataRow)().Where(Function(x) CInt(x("IZ_ID")) = CInt(ulaz("ZagID"))).Concat(zag.Rows.Cast(Of DataRow)().Where(Function(x) CInt(x("IZ_ID")) = CInt(ulaz("ZagID")))).ToList()
                     r.Table.Rows.Remove(r)

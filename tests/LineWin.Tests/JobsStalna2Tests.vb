@@ -315,4 +315,54 @@ Public Class JobsStalna2Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub InventoryItemIsEditedForWriteOffAndThePostingMakesTheWriteOffOrder()
+        Using f As New MainForm
+            Dim d = Nabavka(f)
+            d.Close()
+            ' The header INV-1 of 30 November, its items made for both assets (as in JobsStalnaTests).
+            Dim inv = Pokreni(Of SSInventura)(f, f.rpSiS, f.SSInvetura)
+            Klik(inv.btnNovoZaglavlje)
+            Dim zag = Application.OpenForms.OfType(Of SSInventuraZag)().Single()
+            Assert.True(SacekajDok(Function() zag.txtBroj.Text <> ""))
+            zag.txtBroj.Text = "INV-1"
+            zag.deDatum.EditValue = New Date(Today.Year, 11, 30)
+            Assert.Equal(0, Odgovori(DialogResult.OK, Sub() Klik(zag.btnSnimi)))
+            Assert.True(SacekajDok(Function() inv.GVZag.RowCount = 1 AndAlso inv.GVSta.RowCount = 2))
+            ' The cost centres' code list, as the program's start loads it (the item's edit offers it).
+            classObrJed.QueueObrJed(1)
+            ' The printer's item: first the mistake (the code emptied), then proposed for write-off and marked to write off.
+            inv.GVSta.FocusedRowHandle = inv.GVSta.LocateByValue(0, inv.colIS_SIFRA, "101")
+            Klik(inv.btnIzmjeniStavku)
+            Dim st = Application.OpenForms.OfType(Of SSInventuraSta)().Single()
+            Assert.True(SacekajDok(Function() st.txtSifra.Text = "101"))
+            st.txtSifra.Text = ""
+            Assert.Equal(1, Odgovori(DialogResult.OK, Sub() Klik(st.btnSnimi)))
+            st.txtSifra.Text = "101"
+            st.cboStatus.EditValue = CShort(2)
+            st.ceRashod.Checked = True
+            st.txtNapomena.Text = "Neispravan"
+            Assert.Equal(0, Odgovori(DialogResult.OK, Sub() Klik(st.btnSnimi)))
+            Assert.Empty(Application.OpenForms.OfType(Of SSInventuraSta)())
+            inv.Close()
+            ' Reopened: the item read back.
+            inv = Pokreni(Of SSInventura)(f, f.rpSiS, f.SSInvetura)
+            Assert.True(SacekajDok(Function() inv.GVSta.RowCount = 2))
+            Dim red = inv.GVSta.LocateByValue(0, inv.colIS_SIFRA, "101")
+            Assert.Equal({2, 1}, {inv.colIS_STATUS, inv.colIS_RASHOD}.Select(Function(c) CInt(inv.GVSta.GetRowCellValue(red, c))))
+            Assert.Equal("Neispravan", CStr(inv.GVSta.GetRowCellValue(red, inv.colIS_NAPOMENA)))
+            ' Posting: the message names the write-off order; the header leaves the journal.
+            Assert.Equal(1, Odgovori(DialogResult.OK, Sub() Klik(inv.btnKnjizi)))
+            Assert.True(SacekajDok(Function() inv.GVZag.RowCount = 0))
+            inv.Close()
+            ' The fixed-asset journal holds the order: the printer's whole 600 written off on the header's date.
+            d = Pokreni(Of SSDnevniForm)(f, f.rpSiS, f.SSUnosPodataka)
+            Assert.True(SacekajDok(Function() d.GViewTree.RowCount = 2))
+            Dim rashod = Nalog(d, "RASS", d.colSSM_POTRAZUJE)
+            Assert.Equal({"101"}, rashod.Keys.ToArray())
+            Assert.Equal(600D, rashod("101"))
+            d.Close()
+        End Using
+    End Sub
+
 End Class
