@@ -4,8 +4,9 @@
 ' NG_KONTOAM the depreciation cost, NG_KONTORAS the write-off cost): the assets for the service jobs with their debit,
 ' credit and balance, the depreciation (by months or days) and write-off journals, the posting of an order (its lines
 ' marked posted and, with the ledger, written to family GKStavke), the deletes of lines and orders, the
-' posted orders of a year, the recapitulation of a period, the assets' tiles (list and print) and the inventories
-' (headers, the items made for a header); and the volunteers' items, made from their header and the workers.
+' posted orders of a year, the recapitulation of a period, the assets' tiles (list and print), the inventories
+' (headers, the items made for a header, an item's save, the posting into a write-off order), the opening state of a
+' year, the lists on a day, the cards and the lending; and the volunteers' items, made from their header and the workers.
 Partial Public Class Store
 
     Private Shared ReadOnly StalnaOperacije As String() = {"PopulateGW_Stalna_Servisi", "Amortizacija_Stalna", "AmortizacijaDnevna_Stalna", "Rashod_Stalna", "Knjizi_Stalna", "BrisiNalog_Stalna", "BrisiStavku_Stalna", "PopulateGridPlociceSQL", "StalnaPlocice", "PopulateGridNaloga_Stalna", "StalnaRekapitulacija",
