@@ -4,13 +4,15 @@
 ' NG_KONTOAM the depreciation cost, NG_KONTORAS the write-off cost): the assets for the service jobs with their debit,
 ' credit and balance, the depreciation (by months or days) and write-off journals, the posting of an order (its lines
 ' marked posted and, with the ledger, written to family GKStavke), the deletes of lines and orders, the
-' posted orders of a year, the recapitulation of a period, the assets' tiles (list and print) and the inventories
-' (headers, the items made for a header); and the volunteers' items, made from their header and the workers.
+' posted orders of a year, the recapitulation of a period, the assets' tiles (list and print), the inventories
+' (headers, the items made for a header, an item's save, the posting into a write-off order), the opening state of a
+' year, the lists on a day, the cards and the lending; and the volunteers' items, made from their header and the workers.
 Partial Public Class Store
 
     Private Shared ReadOnly StalnaOperacije As String() = {"PopulateGW_Stalna_Servisi", "Amortizacija_Stalna", "AmortizacijaDnevna_Stalna", "Rashod_Stalna", "Knjizi_Stalna", "BrisiNalog_Stalna", "BrisiStavku_Stalna", "PopulateGridPlociceSQL", "StalnaPlocice", "PopulateGridNaloga_Stalna", "StalnaRekapitulacija",
         "PopulateCBOGodinaSSInventura", "PopulateGRIDZagSSInventura", "PopulateGRIDStaSSInventura", "SS_INV_DajMiSljedeciBrojDokumenta", "SS_INV_DaLiInventuraSaOvimBrojemVecPostoji",
-        "SS_INV_SaveZag", "SS_INV_KreirajSveStavkeZaInventuru", "SS_INV_DeleteZag", "SS_INV_DeleteSta"}
+        "SS_INV_SaveZag", "SS_INV_KreirajSveStavkeZaInventuru", "SS_INV_DeleteZag", "SS_INV_DeleteSta",
+        "GK_SS_PocStanje_Byte", "Stalna_Izvjestaj5Polja", "KarticeIzvjestajBrziByte", "SS_INV_SaveSta", "SS_INV_Knjizi"}
 
     Private Shared Function SSIznos(r As DataRow, kolona As String) As Decimal
         Return If(r.Table.Columns.Contains(kolona) AndAlso Not IsDBNull(r(kolona)), CDec(r(kolona)), 0D)
@@ -25,6 +27,7 @@ Partial Public Class Store
     ''' <summary>The answer of one of StalnaOperacije; Nothing for any other operation.</summary>
     Private Function StalnaSredstva(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
         If op.Name = "VOL_PopulateGridSta" Then VolonterskeStavke(firma, ulaz) : Return Nothing
+        If op.Contract = "ICloudSifrarnici" AndAlso {"PopulateGrid_Reversi", "Snimi_Revers", "Print_Reversi"}.Contains(op.Name) AndAlso {"5", "Stalna", ""}.Contains(Convert.ToString(ulaz("MyPosiljalac"))) Then Return SSReversi(op, firma, ulaz)
         If Not StalnaOperacije.Contains(op.Name) OrElse (op.Contract <> "ICloudGK" AndAlso Not op.Name.StartsWith("SS_INV_")) Then Return Nothing
         ' The recapitulation names its company FrimaID.
         If ulaz.ContainsKey("FrimaID") Then firma = Convert.ToString(ulaz("FrimaID"))
@@ -67,7 +70,8 @@ Partial Public Class Store
                     odgovor.Tables.Add(t)
                     Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
                 Case "PopulateCBOGodinaSSInventura", "PopulateGRIDZagSSInventura", "PopulateGRIDStaSSInventura", "SS_INV_DajMiSljedeciBrojDokumenta",
-                     "SS_INV_DaLiInventuraSaOvimBrojemVecPostoji", "SS_INV_SaveZag", "SS_INV_KreirajSveStavkeZaInventuru", "SS_INV_DeleteZag", "SS_INV_DeleteSta"
+                     "SS_INV_DaLiInventuraSaOvimBrojemVecPostoji", "SS_INV_SaveZag", "SS_INV_KreirajSveStavkeZaInventuru", "SS_INV_DeleteZag", "SS_INV_DeleteSta",
+                     "SS_INV_SaveSta", "SS_INV_Knjizi"
                     Return Inventura(op, firma, ulaz, sredstva, linije)
                 Case "StalnaRekapitulacija"
                     ' Each asset's posted lines by document date (isDatNalog 1: by order date): before the period (POC), in it
@@ -96,6 +100,71 @@ Partial Public Class Store
                     Dim odgovor As New DataSet("DS_Reports1")
                     odgovor.Tables.Add(t)
                     Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
+                Case "GK_SS_PocStanje_Byte"
+                    ' The assets' opening state of a year (iVrsta 5; the ledger's own is Knjiga.vb's): each asset's posted
+                    ' lines of the earlier years, its debit, credit and balance.
+                    If CInt(ulaz("iVrsta")) <> 5 Then Return Nothing
+                    Dim godina = CInt(Val(ulaz("xGodina")))
+                    Dim t As New DataTable("PocetnoStanje")
+                    t.Columns.Add("SIFRA") : t.Columns.Add("NAZIV") : t.Columns.Add("DUGUJE", GetType(Decimal)) : t.Columns.Add("POTRAZUJE", GetType(Decimal)) : t.Columns.Add("SALDO", GetType(Decimal))
+                    For Each s In sredstva
+                        Dim sifra = Convert.ToString(s("SS_SIFRA"))
+                        Dim njegove = linije.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("SSM_SIFRA")) = sifra AndAlso True.Equals(x("SSM_KNJIZENO")) AndAlso CDate(x("SSM_DATNALOG")).Year < godina).ToList()
+                        If njegove.Count = 0 Then Continue For
+                        Dim dug = njegove.Sum(Function(x) SSIznos(x, "SSM_DUGUJE")), pot = njegove.Sum(Function(x) SSIznos(x, "SSM_POTRAZUJE"))
+                        t.Rows.Add(sifra, s("SS_NAZIV"), dug, pot, dug - pot)
+                    Next
+                    Dim odgovor As New DataSet("Nalozi")
+                    odgovor.Tables.Add(t)
+                    Return New Dictionary(Of String, Object) From {{"", Zip.Spakuj(odgovor)}, {"sMessage", ""}}
+                Case "Stalna_Izvjestaj5Polja"
+                    ' The assets' lists on a day (ListReport5Grupa "StalnaListe"): each asset with posted lines by document
+                    ' date up to the day, F1 code, F2 name, F3 debit (purchase), F4 credit (written off), F5 balance, GRUPA its
+                    ' group's name (iVrsta 1, 4, 12: its cost centre's), and the group's accounts the report filters by.
+                    Dim naDan = CDate(ulaz("Datum")).Date
+                    Dim jedinice = SSRedovi(firma, "ObrJed")
+                    Dim t As New DataTable("DTFields5Group")
+                    For Each k In {"F1", "F2", "F3:Decimal", "F4:Decimal", "F5:Decimal", "GRUPA", "NG_KONTO", "NG_KONTOAM", "NG_KONTOISP", "NG_KONTORAS"}
+                        Dim d = k.Split(":"c)
+                        t.Columns.Add(d(0), If(d.Length > 1, GetType(Decimal), GetType(String)))
+                    Next
+                    For Each s In sredstva
+                        Dim sifra = Convert.ToString(s("SS_SIFRA"))
+                        Dim njegove = linije.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("SSM_SIFRA")) = sifra AndAlso True.Equals(x("SSM_KNJIZENO")) AndAlso Not IsDBNull(x("SSM_DATDOK")) AndAlso CDate(x("SSM_DATDOK")).Date <= naDan).ToList()
+                        If njegove.Count = 0 Then Continue For
+                        Dim dug = njegove.Sum(Function(x) SSIznos(x, "SSM_DUGUJE")), pot = njegove.Sum(Function(x) SSIznos(x, "SSM_POTRAZUJE"))
+                        Dim g = grupa(sifra)
+                        Dim oj = jedinice.FirstOrDefault(Function(j) Convert.ToString(j("OJ_ID")) = Convert.ToString(s("SS_OBRJED")))
+                        Dim grupaNaziv = If({1, 4, 12}.Contains(CInt(ulaz("iVrsta"))), If(oj Is Nothing, DBNull.Value, oj("OJ_NAZIV")), If(g Is Nothing, DBNull.Value, g("NG_NAZIV")))
+                        t.Rows.Add(sifra, s("SS_NAZIV"), dug, pot, dug - pot, grupaNaziv, If(g Is Nothing, DBNull.Value, g("NG_KONTO")), If(g Is Nothing, DBNull.Value, g("NG_KONTOAM")), If(g Is Nothing, DBNull.Value, g("NG_KONTOISP")), If(g Is Nothing, DBNull.Value, g("NG_KONTORAS")))
+                    Next
+                    Dim odgovor As New DataSet("DS_Reports1")
+                    odgovor.Tables.Add(t)
+                    Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
+                Case "KarticeIzvjestajBrziByte"
+                    ' The assets' cards (report KarticeStalna; the ledger's cards are Knjiga.vb's): each asset's posted lines up
+                    ' to the period's end by order date, those before it in one opening row (ID 0). The chosen assets come
+                    ' encrypted: the stand-in decodes nothing and gives all.
+                    If Convert.ToString(ulaz("nazivIzvjestaja")) <> "KarticeStalna" Then Return Nothing
+                    Dim od = CDate(ulaz("OdDatuma")).Date, doDat = CDate(ulaz("DoDatuma")).Date
+                    Dim t = NovaKartica()
+                    For Each r In linije.Rows.Cast(Of DataRow)().Where(Function(x) True.Equals(x("SSM_KNJIZENO")) AndAlso CDate(x("SSM_DATNALOG")).Date <= doDat AndAlso (Not CBool(ulaz("SamoTekuciPeriod")) OrElse CDate(x("SSM_DATNALOG")).Date >= od)).OrderBy(Function(x) CDate(x("SSM_DATNALOG")))
+                        Dim sifra = Convert.ToString(r("SSM_SIFRA"))
+                        Dim s = sredstva.FirstOrDefault(Function(x) Convert.ToString(x("SS_SIFRA")) = sifra)
+                        Dim naziv = sifra & " - " & If(s Is Nothing, "", Convert.ToString(s("SS_NAZIV")))
+                        Dim dug = SSIznos(r, "SSM_DUGUJE"), pot = SSIznos(r, "SSM_POTRAZUJE")
+                        Dim pocetni = t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) CStr(x("SIFRA")) = sifra AndAlso CInt(x("ID")) = 0)
+                        If CDate(r("SSM_DATNALOG")).Date >= od Then
+                            t.Rows.Add(r("SSM_ID"), 0, sifra, naziv, "", r("SSM_VN"), r("SSM_NALOG"), r("SSM_DATNALOG"), r("SSM_DOK"), r("SSM_DATDOK"), DBNull.Value, r("SSM_OPIS"), If(s Is Nothing, "", Convert.ToString(s("SS_OBRJED"))), dug, pot, dug - pot)
+                        ElseIf pocetni Is Nothing Then
+                            t.Rows.Add(0, 0, sifra, naziv, "", "", "", od, "", od, DBNull.Value, "Pocetno stanje", "", dug, pot, dug - pot)
+                        Else
+                            pocetni("DUG") = CDec(pocetni("DUG")) + dug : pocetni("POT") = CDec(pocetni("POT")) + pot : pocetni("SAL") = CDec(pocetni("DUG")) - CDec(pocetni("POT"))
+                        End If
+                    Next
+                    Dim odgovor As New DataSet("Izvjestaji1")
+                    odgovor.Tables.Add(t)
+                    Return New Dictionary(Of String, Object) From {{"", Napravi(op.ReturnType, "Result", odgovor, VrstaOperacije.Citanje, Nothing)}}
                 Case "PopulateGridNaloga_Stalna"
                     ' The posted orders of the period's year (Period: " AND YEAR(GKM_DATNALOG) = 2026"), with their kind's name.
                     Dim godina = CInt(Val(Text.RegularExpressions.Regex.Match(Convert.ToString(ulaz("Period")), "\d{4}").Value))
@@ -269,9 +338,44 @@ Partial Public Class Store
                     If njegove.Count > 0 AndAlso njegove.Sum(Function(x) SSIznos(x, "SSM_DUGUJE") - SSIznos(x, "SSM_POTRAZUJE")) <= 0 Then Continue For
                     If sta.Select("IZ_ID = " & zagId & " AND IS_SIFRA = '" & sifra.Replace("'", "''") & "'").Length > 0 Then Continue For
                     id += 1
-                    sta.Rows.Add(id, zagId, sifra, 0S, DBNull.Value, s("SS_OBRJED"), 0S)
+                    ' No note, and the asset's cost centre or none, as empty texts (the item's edit reads them into strings).
+                    sta.Rows.Add(id, zagId, sifra, 0S, "", Convert.ToString(s("SS_OBRJED")), 0S)
                 Next
                 Return New Dictionary(Of String, Object) From {{"sMessage", ""}}
+            Case "SS_INV_SaveSta"
+                ' An item of a header, new (-1) or by its id: asset, status (0 unchecked, 1 checked, 2 proposed for write-off), note, cost centre, write-off 1/0.
+                Dim id = CInt(ulaz("StaID_Minus1New"))
+                Dim r = sta.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) CInt(x("IS_ID")) = id)
+                If r Is Nothing Then
+                    id = sta.Rows.Cast(Of DataRow)().Select(Function(x) CInt(x("IS_ID"))).DefaultIfEmpty(0).Max() + 1
+                    r = sta.Rows.Add(id, ulaz("ZagID"))
+                End If
+                r("IS_SIFRA") = ulaz("Sifra") : r("IS_STATUS") = ulaz("Status") : r("IS_NAPOMENA") = ulaz("Napomena") : r("IS_OBRJED") = ulaz("ObrJed") : r("IS_RASHOD") = ulaz("Rashod")
+                Return New Dictionary(Of String, Object) From {{"", id}}
+            Case "SS_INV_Knjizi"
+                ' The posting of a header: its items marked for write-off go to a new write-off order RASS of the header's
+                ' date, each crediting what is left of the asset (as Rashod_Stalna); the header is posted. Gives the order's number.
+                Dim z = zag.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) CInt(x("IZ_ID")) = CInt(ulaz("ZagID")))
+                If z Is Nothing OrElse True.Equals(z("IZ_KNJIZENO")) Then Return New Dictionary(Of String, Object) From {{"", "ERROR: no unposted inventory " & Convert.ToString(ulaz("ZagID"))}}
+                Dim datum = CDate(z("IZ_DATDOK")).Date
+                Dim nalog = (linije.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("SSM_VN")) = "RASS" AndAlso CDate(x("SSM_DATNALOG")).Year = datum.Year).Select(Function(x) CInt(Val(x("SSM_NALOG")))).DefaultIfEmpty(0).Max() + 1).ToString("000000")
+                Dim id = linije.Rows.Cast(Of DataRow)().Select(Function(x) SSIznos(x, "SSM_ID")).DefaultIfEmpty(0D).Max()
+                Dim grupe = SSRedovi(firma, "NomGrupe")
+                For Each st In sta.Rows.Cast(Of DataRow)().Where(Function(x) CInt(x("IZ_ID")) = CInt(z("IZ_ID")) AndAlso Not IsDBNull(x("IS_RASHOD")) AndAlso CInt(x("IS_RASHOD")) = 1)
+                    Dim sifra = Convert.ToString(st("IS_SIFRA"))
+                    Dim ostatak = linije.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("SSM_SIFRA")) = sifra).Sum(Function(x) SSIznos(x, "SSM_DUGUJE") - SSIznos(x, "SSM_POTRAZUJE"))
+                    If ostatak <= 0 Then Continue For
+                    Dim s = sredstva.FirstOrDefault(Function(x) Convert.ToString(x("SS_SIFRA")) = sifra)
+                    Dim g = If(s Is Nothing, Nothing, grupe.FirstOrDefault(Function(x) Convert.ToString(x("NG_GRUPA")) = Convert.ToString(s("SS_NOMGRUPA"))))
+                    id += 1
+                    Dim r = linije.NewRow()
+                    r("SSM_ID") = id : r("SSM_VN") = "RASS" : r("SSM_NALOG") = nalog : r("SSM_DATNALOG") = datum : r("SSM_GODINA") = datum.Year
+                    r("SSM_SIFRA") = sifra : r("SSM_DOK") = z("IZ_DOK") : r("SSM_DATDOK") = datum : r("SSM_PROTUKONTO") = If(g Is Nothing, DBNull.Value, g("NG_KONTORAS"))
+                    r("SSM_OPIS") = st("IS_NAPOMENA") : r("SSM_DUGUJE") = 0D : r("SSM_POTRAZUJE") = ostatak : r("SSM_SALDO") = -ostatak : r("SSM_KNJIZENO") = False
+                    linije.Rows.Add(r)
+                Next
+                z("IZ_KNJIZENO") = True
+                Return New Dictionary(Of String, Object) From {{"", If(linije.Select("SSM_VN = 'RASS' AND SSM_NALOG = '" & nalog & "'").Length = 0, "", nalog)}}
             Case "SS_INV_DeleteZag"
                 For Each r In sta.Rows.Cast(Of DataRow)().Where(Function(x) CInt(x("IZ_ID")) = CInt(ulaz("ZagID"))).Concat(zag.Rows.Cast(Of DataRow)().Where(Function(x) CInt(x("IZ_ID")) = CInt(ulaz("ZagID")))).ToList()
                     r.Table.Rows.Remove(r)
@@ -309,5 +413,60 @@ Partial Public Class Store
             Next
         End SyncLock
     End Sub
+
+    ''' <summary>
+    ''' The assets' lending (ReversiSitniForm of the fixed assets, MyPosiljalac 5): the list is each kept asset with its lending
+    ''' (SS_REV, SS_REV_PARTNER the borrowing worker, SS_REV_DATUM, SS_REV_NAPOMENA; not lent until saved); Snimi_Revers (its only
+    ''' caller sends no sender) keeps the rows sent by asset code (family SSReversi); Print_Reversi gives the lent asset's receipt (table Revers).
+    ''' </summary>
+    Private Function SSReversi(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        SyncLock _lock
+            Dim ds = Kept(firma, "SSReversi", True)
+            If ds.Tables.Count = 0 Then
+                Dim k = ds.Tables.Add("tblSSReversi")
+                k.Columns.Add("SS_SIFRA") : k.Columns.Add("SS_REV", GetType(Boolean)) : k.Columns.Add("SS_REV_PARTNER") : k.Columns.Add("SS_REV_DATUM", GetType(Date)) : k.Columns.Add("SS_REV_NAPOMENA")
+            End If
+            Dim posudbe = ds.Tables(0)
+            Dim posudba = Function(sifra As String) posudbe.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("SS_SIFRA")) = sifra)
+            Select Case op.Name
+                Case "Snimi_Revers"
+                    For Each r As DataRow In CType(ulaz("DS"), DataSet).Tables(0).Rows
+                        Dim p = posudba(Convert.ToString(r("SS_SIFRA")))
+                        If p Is Nothing Then p = posudbe.Rows.Add(r("SS_SIFRA"))
+                        For Each c In {"SS_REV", "SS_REV_PARTNER", "SS_REV_DATUM", "SS_REV_NAPOMENA"}
+                            p(c) = r(c)
+                        Next
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", True}, {"sMessage", ""}}
+                Case "PopulateGrid_Reversi"
+                    Dim t = posudbe.Clone()
+                    t.TableName = "Reversi"
+                    t.Columns.Add("SS_NAZIV")
+                    For Each s In SSRedovi(firma, "Stalna")
+                        Dim p = posudba(Convert.ToString(s("SS_SIFRA")))
+                        t.Rows.Add(s("SS_SIFRA"), If(p Is Nothing, False, p("SS_REV")), If(p Is Nothing, "", p("SS_REV_PARTNER")), If(p Is Nothing, DBNull.Value, p("SS_REV_DATUM")), If(p Is Nothing, "", p("SS_REV_NAPOMENA")), s("SS_NAZIV"))
+                    Next
+                    Dim odgovor As New DataSet("Reversi")
+                    odgovor.Tables.Add(t)
+                    Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
+                Case Else
+                    ' The receipt of a lent asset: its code and name, the worker (name from the partners), date and note.
+                    Dim t As New DataTable("Revers")
+                    For Each k In {"Broj", "Datum:Date", "Sifra", "Naziv", "Zaposleni", "Napomena"}
+                        t.Columns.Add(k.Split(":"c)(0), If(k.EndsWith(":Date"), GetType(Date), GetType(String)))
+                    Next
+                    Dim sifra = Convert.ToString(ulaz("zaSifru"))
+                    Dim p = posudba(sifra)
+                    Dim s = SSRedovi(firma, "Stalna").FirstOrDefault(Function(x) Convert.ToString(x("SS_SIFRA")) = sifra)
+                    If p IsNot Nothing AndAlso True.Equals(p("SS_REV")) AndAlso s IsNot Nothing Then
+                        Dim radnik = SSRedovi(firma, "Partneri").FirstOrDefault(Function(x) Convert.ToString(x("P_SIFRA")) = Convert.ToString(p("SS_REV_PARTNER")))
+                        t.Rows.Add(DBNull.Value, p("SS_REV_DATUM"), sifra, s("SS_NAZIV"), If(radnik Is Nothing, p("SS_REV_PARTNER"), radnik("P_NAZIV")), p("SS_REV_NAPOMENA"))
+                    End If
+                    Dim odgovor As New DataSet("Revers")
+                    odgovor.Tables.Add(t)
+                    Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
+            End Select
+        End SyncLock
+    End Function
 
 End Class
