@@ -1,0 +1,147 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports LineWin
+
+' Goods documents beyond their save, third round (issue 19): the deletes of a transfer and of a supplier order. Each
+' job is run from MainForm's ribbon click against the stand-in cloud server (stubs/CloudServer, in-process on
+' 127.0.0.1), and the program's own reload reads the result back. The seed, the code lists, the customer order and
+' the small helpers are JobsDokumenti2Tests' (called by reflection, as that class calls JobsProizvodnjaTests').
+Public Class JobsDokumenti3Tests
+    Implements IDisposable
+
+    Private ReadOnly server As CloudServer.Server
+
+    Public Sub New()
+        Prijavi()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, CStr(D2("Podaci")), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        server.Stop()
+    End Sub
+
+    ' One of JobsDokumenti2Tests' helpers.
+    Private Shared Function D2(ByVal ime As String, ParamArray argumenti As Object()) As Object
+        Return GetType(JobsDokumenti2Tests).GetMethod(ime, BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, argumenti)
+    End Function
+
+    Private Shared Function Tekstovi(ByVal poziv As Action) As List(Of String)
+        Return CType(D2("Tekstovi", poziv), List(Of String))
+    End Function
+
+    Private Shared Sub Tipka(ByVal view As DevExpress.XtraGrid.Views.Base.BaseView, ByVal tipka As Keys)
+        D2("Tipka", view, tipka)
+    End Sub
+
+    Private Shared Function Prijenosnice(ByVal f As MainForm) As PrijenosniceForm
+        Dim p = Otvori(Of PrijenosniceForm)(f, f.rpVP, f.btnVPPrijenosnice)
+        Dim h = p.Handle
+        D2("Ucitana", p)
+        Assert.True(SacekajDok(Function() p.GCZag.DataSource IsNot Nothing))
+        Return p
+    End Function
+
+    ' A transfer's deletes (VP page): a transfer made from a customer order (A1 2, A2 3); Delete on its lines' grid
+    ' deletes A2 after the question, on the headers' grid the transfer; a new screen reads back one line, then none.
+    <Fact>
+    Public Sub TransferDeletesALineThenItself()
+        D2("Sifre")
+        D2("Narudzba")
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim nar = CType(D2("Kupaca", f, f.rpVP, f.btnVPNarudzbeKupaca), RMNarudzbeKupacaForm)
+            Assert.True(SacekajDok(Function() nar.GVZag.RowCount = 1 AndAlso nar.GVSta.RowCount = 2))
+            Assert.Equal(0, ZatvoriPoruke(Sub() D2("KlikStavke", nar.btnServisPrijenosnica)))
+            ZatvoriPoruke(Sub() nar.Close())
+            Dim p = Prijenosnice(f)
+            Assert.True(SacekajDok(Function() p.GVZag.RowCount = 1 AndAlso p.GVSta.RowCount = 2))
+            Dim a2 = p.GVSta.LocateByValue(0, p.colRMS_SIFRA, "A2")
+            p.GVSta.ClearSelection()
+            p.GVSta.FocusedRowHandle = a2
+            p.GVSta.SelectRow(a2)
+            Assert.Single(Tekstovi(Sub() Tipka(p.GVSta, Keys.Delete)))
+            Assert.Equal(1, p.GVSta.RowCount)
+            Sacekaj(5)
+            ZatvoriPoruke(Sub() p.Close())
+        End Using
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim p = Prijenosnice(f)
+            Assert.True(SacekajDok(Function() p.GVZag.RowCount = 1 AndAlso p.GVSta.RowCount = 1))
+            Sacekaj(5)
+            Assert.Equal("A1", p.GVSta.GetRowCellValue(0, p.colRMS_SIFRA))
+            p.GVZag.SelectRow(p.GVZag.FocusedRowHandle)
+            Assert.Single(Tekstovi(Sub() Tipka(p.GVZag, Keys.Delete)))
+            Assert.Equal(0, p.GVZag.RowCount)
+            Sacekaj(5)
+            ZatvoriPoruke(Sub() p.Close())
+        End Using
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim p = Prijenosnice(f)
+            Sacekaj(10)
+            Assert.Equal(0, p.GVZag.RowCount)
+            ZatvoriPoruke(Sub() p.Close())
+        End Using
+    End Sub
+
+    Private Shared Function Dobavljaca(ByVal f As MainForm) As NarudzbeDobavForm
+        Dim nar = Otvori(Of NarudzbeDobavForm)(f, f.rpVP, f.btnVPNaruzbeDobavljaca)
+        Dim h = nar.Handle
+        D2("Ucitana", nar)
+        Assert.True(SacekajDok(Function() nar.GCZag.DataSource IsNot Nothing))
+        Return nar
+    End Function
+
+    ' A supplier order's deletes (VP page): an order of K1 in warehouse 1 with A1 x 4 and A2 x 6 saved through its
+    ' screen; Delete on the lines' grid deletes A2 after the question, on the headers' grid the order; a new screen
+    ' reads back one line, then no order.
+    <Fact>
+    Public Sub SupplierOrderDeletesALineThenTheOrder()
+        D2("Sifre")
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim nar = Dobavljaca(f)
+            Klik(nar.btnNovoZaglavlje)
+            D2("Unesi", nar.txtDobavljac, "K1")
+            nar.LookUpSkladista.EditValue = 1
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(nar.btnSnimiZag)))
+            Assert.True(SacekajDok(Function() nar.GVZag.RowCount = 1 AndAlso CInt(nar.GVZag.GetFocusedRowCellValue(nar.colRMZ_ID)) > 0))
+            For Each s In {({"A1", 4D}), ({"A2", 6D})}
+                Klik(nar.btnNovaStavka)
+                Assert.True(CBool(D2("Unesi", nar.txtSifra, CStr(s(0)))))
+                nar.ceKolicina.EditValue = s(1)
+                D2("Unesi", nar.ceKolicina, CStr(s(1)))
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(nar.btnSnimiSta)))
+            Next
+            Assert.True(SacekajDok(Function() nar.GVSta.RowCount = 2 AndAlso Enumerable.Range(0, 2).All(Function(i) CInt(nar.GVSta.GetRowCellValue(i, nar.colRMS_ID)) > 0)))
+            Dim a2 = nar.GVSta.LocateByValue(0, nar.colRMS_SIFRA, "A2")
+            nar.GVSta.FocusedRowHandle = a2
+            Assert.Single(Tekstovi(Sub() Tipka(nar.GVSta, Keys.Delete)))
+            Assert.Equal(1, nar.GVSta.RowCount)
+            Sacekaj(5)
+            ZatvoriPoruke(Sub() nar.Close())
+        End Using
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim nar = Dobavljaca(f)
+            Assert.True(SacekajDok(Function() nar.GVZag.RowCount = 1 AndAlso nar.GVSta.RowCount = 1))
+            Sacekaj(5)
+            Assert.Equal("A1", nar.GVSta.GetRowCellValue(0, nar.colRMS_SIFRA))
+            Assert.Single(Tekstovi(Sub() Tipka(nar.GVZag, Keys.Delete)))
+            Assert.Equal(0, nar.GVZag.RowCount)
+            Sacekaj(5)
+            ZatvoriPoruke(Sub() nar.Close())
+        End Using
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim nar = Dobavljaca(f)
+            Sacekaj(10)
+            Assert.Equal(0, nar.GVZag.RowCount)
+            ZatvoriPoruke(Sub() nar.Close())
+        End Using
+    End Sub
+
+End Class
