@@ -14,13 +14,24 @@ Public Class JobsDokumenti3Tests
 
     Public Sub New()
         Prijavi()
-        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, CStr(D2("Podaci")), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, Podaci(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
         server.Start()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         server.Stop()
     End Sub
+
+    ' JobsDokumenti2Tests' seed, with the credit note's article KO priced in the wholesale warehouse (the credit note's
+    ' line takes its code from the price list).
+    Private Shared Function Podaci() As String
+        Dim folder = CStr(D2("Podaci"))
+        Dim ds As New DataSet()
+        ds.ReadXml(Path.Combine(folder, "SkladCijene_Stream.xml"))
+        ds.Tables(0).Rows.Add(1, "KO", "0", "0", "0", "true", "true")
+        ds.WriteXml(Path.Combine(folder, "SkladCijene_Stream.xml"), XmlWriteMode.IgnoreSchema)
+        Return folder
+    End Function
 
     ' One of JobsDokumenti2Tests' helpers.
     Private Shared Function D2(ByVal ime As String, ParamArray argumenti As Object()) As Object
@@ -141,6 +152,45 @@ Public Class JobsDokumenti3Tests
             Sacekaj(10)
             Assert.Equal(0, nar.GVZag.RowCount)
             ZatvoriPoruke(Sub() nar.Close())
+        End Using
+    End Sub
+
+    ' The invoices' credit note (list menu cm_KreirajKO) of an invoice made from a customer order (A1 2 x 10, A2 3 x 5,
+    ' 35 without VAT): a new document of K1 of the kind the screen gives it (the invoices' 21 less 10), numbered 000001,
+    ' with one line of the article KO, quantity -1 at the invoice's total without VAT; the program's list of that kind
+    ' in the wholesale warehouse (the VP supplier orders' screen) reads it back.
+    <Fact>
+    Public Sub CreditNoteOfAnInvoiceIsADocumentWithOneLineOfItsTotal()
+        D2("Sifre")
+        Using c As New classArtikal
+            Dim r = classArtikal.cacheArtikli.NewRow()
+            r("ART_SIFRA") = "KO" : r("ART_NAZIV") = "Knjizno odobrenje" : r("ART_JM") = "kom" : r("ART_GRUPA") = 1 : r("ART_TARIFA") = "E" : r("ART_VRSTA") = 0 : r("ART_AKTIVNO") = True
+            c.Snimi(r)
+        End Using
+        classArtikal.QueueArtikli(1)
+        D2("Narudzba")
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim nar = CType(D2("Kupaca", f, f.rpVP, f.btnVPNarudzbeKupaca), RMNarudzbeKupacaForm)
+            Assert.True(SacekajDok(Function() nar.GVZag.RowCount = 1 AndAlso nar.GVSta.RowCount = 2))
+            Assert.Equal(0, ZatvoriPoruke(Sub() D2("KlikStavke", nar.btnServisFaktura)))
+            ZatvoriPoruke(Sub() nar.Close())
+            Dim fak = Otvori(Of FaktureForm)(f, f.rpVP, f.btnVPFakture)
+            h = fak.Handle
+            D2("Ucitana", fak)
+            Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso fak.GVSta.RowCount = 2))
+            Assert.Empty(Tekstovi(Sub() fak.cm_KreirajKO.PerformClick()))
+            Sacekaj(10)
+            ZatvoriPoruke(Sub() fak.Close())
+            ' Kind 11 in the wholesale warehouse is what the VP supplier orders' screen lists.
+            Dim nar2 = Dobavljaca(f)
+            Assert.True(SacekajDok(Function() nar2.GVZag.RowCount = 1 AndAlso nar2.GVSta.RowCount = 1))
+            Assert.Equal("K1", nar2.GVZag.GetFocusedRowCellValue(nar2.colRMZ_PARTNER))
+            Assert.Equal("000001", nar2.GVZag.GetFocusedRowCellValue(nar2.colRMZ_DOK))
+            Assert.Equal("KO", nar2.GVSta.GetRowCellValue(0, nar2.colRMS_SIFRA))
+            Assert.Equal({-1D, 35D}, {CDec(nar2.GVSta.GetRowCellValue(0, "RMS_IZLAZ")), CDec(nar2.GVSta.GetRowCellValue(0, "RMS_VPC"))})
+            Sacekaj(5)
+            ZatvoriPoruke(Sub() nar2.Close())
         End Using
     End Sub
 
