@@ -1,6 +1,7 @@
 ' Stand-in cloud server: the deletes of the goods documents that Roba.vb keeps (a header goes with its lines, a
 ' transfer with its receiving side), a new document made from an order (FaktServis_SnimanjeNoveFakture), a copied
-' document's lines, a customer order made by its wizard, the print data of an invoice's delivery note and of an
+' document's lines, a customer order made by its wizard, the supplier orders' line wizard's articles and the lines it
+' saves, the print data of an invoice's delivery note and of an
 ' order's warehouse order and the exchange-rate list's import. The ids come as the program sends them: one id or a
 ' comma-separated list (xNiz, ZagIDs, nizID, ZagID, Niz, stavkaID).
 Partial Public Class Store
@@ -88,6 +89,72 @@ Partial Public Class Store
                 Next
             End SyncLock
             Return New Dictionary(Of String, Object) From {{"", ispis}}
+        End If
+        ' The supplier orders' line wizard (NarudzbeDobavljaca_WizardStavkiByte): the articles of the warehouse's price list
+        ' whose producer, importer, group, brand or mark is among those checked (quoted/comma lists), with their purchase
+        ' price, nothing ordered yet (RMS_IZLAZ 0), their stock in the warehouse (table Stanja: the kept lines in less out;
+        ' orders and pro-formas move none) and the price list's purchase price as the last purchase's (ZadnjaNabavka).
+        If op.Name = "NarudzbeDobavljaca_WizardStavkiByte" Then
+            Dim lista = Function(k As String) Convert.ToString(ulaz(k)).Split(","c).Select(Function(x) x.Trim().Trim("'"c)).Where(Function(x) x <> "").ToList()
+            Dim skladiste = Convert.ToString(ulaz("Skladiste"))
+            Dim uslovi = {Tuple.Create("ART_PROIZVID", lista("xNizProizvodjaca")), Tuple.Create("ART_UVOZNIK", lista("xNizUvoznika")), Tuple.Create("ART_GRUPA", lista("xNizGrupa")),
+                          Tuple.Create("ART_MARKA", lista("xNizMarke")), Tuple.Create("ART_BREND", lista("xNizBrend"))}
+            Dim izlaz As New DataSet("Stavke")
+            Dim t = izlaz.Tables.Add("Artikli")
+            For Each k In {"ART_SIFRA", "ART_NAZIV", "ART_JM", "ART_KATBR", "ART_GRUPA", "ART_MARKA", "ART_BREND", "ART_ZAMJENSKI"}
+                t.Columns.Add(k)
+            Next
+            For Each k In {"SKC_NC", "SKC_FC", "SKC_FV", "SKC_CIJENABEZ", "RMS_IZLAZ", "PRODAJA", "RASPOLOZIVO"}
+                t.Columns.Add(k, GetType(Decimal))
+            Next
+            Dim stanja = izlaz.Tables.Add("Stanja")
+            stanja.Columns.Add("RMS_SIFRA") : stanja.Columns.Add("RMZ_SKLADISTE")
+            For Each k In {"STANJE", "RASPOLOZIVO", "PRODAJA"}
+                stanja.Columns.Add(k, GetType(Decimal))
+            Next
+            ' The last purchase's prices the saved lines take (RMS_NC, RMS_FC): the price list's purchase price.
+            Dim nabavka = izlaz.Tables.Add("ZadnjaNabavka")
+            nabavka.Columns.Add("RMS_SIFRA") : nabavka.Columns.Add("RMS_NC", GetType(Decimal)) : nabavka.Columns.Add("RMS_FC", GetType(Decimal))
+            SyncLock _lock
+                Dim cijene = Redovi(Kept(firma, "SkladCijene_Stream", False)).Where(Function(c) Convert.ToString(c("SKC_SKLADISTE")) = skladiste).ToDictionary(Function(c) Convert.ToString(c("SKC_SIFRA")))
+                Dim ds = Kept(firma, "Robno", True)
+                Dim zaglavlja = RobnaTabela(ds, "tblRMZag").Rows.Cast(Of DataRow)().Where(Function(z) Not {1, 3}.Contains(CInt(If(IsDBNull(z("RMZ_VD")), 0, z("RMZ_VD"))) \ 10) AndAlso Convert.ToString(z("RMZ_SKLADISTE")) = skladiste).ToDictionary(Function(z) Convert.ToString(z("RMZ_ID")))
+                Dim broj = Function(r As DataRow, k As String) If(Not r.Table.Columns.Contains(k) OrElse IsDBNull(r(k)), 0D, Convert.ToDecimal(r(k)))
+                For Each a In Redovi(Kept(firma, "Artikli", False))
+                    Dim sifra = Convert.ToString(a("ART_SIFRA"))
+                    If Not cijene.ContainsKey(sifra) OrElse Not uslovi.Any(Function(u) a.Table.Columns.Contains(u.Item1) AndAlso u.Item2.Contains(Convert.ToString(a(u.Item1)))) Then Continue For
+                    Dim stanje = RobnaTabela(ds, "tblRMSta").Rows.Cast(Of DataRow)().Where(Function(x) zaglavlja.ContainsKey(Convert.ToString(x("RMZ_ID"))) AndAlso Convert.ToString(x("RMS_SIFRA")) = sifra).Sum(Function(x) broj(x, "RMS_ULAZ") - broj(x, "RMS_IZLAZ"))
+                    Dim nc = broj(cijene(sifra), "SKC_NC")
+                    Dim tekst = Function(k As String) If(a.Table.Columns.Contains(k) AndAlso Not IsDBNull(a(k)), Convert.ToString(a(k)), "")
+                    t.Rows.Add(sifra, tekst("ART_NAZIV"), tekst("ART_JM"), tekst("ART_KATBR"), tekst("ART_GRUPA"), tekst("ART_MARKA"), tekst("ART_BREND"), tekst("ART_ZAMJENSKI"), nc, nc, 0D, broj(cijene(sifra), "SKC_CIJENABEZ"), 0D, 0D, stanje)
+                    stanja.Rows.Add(sifra, skladiste, stanje, stanje, 0D)
+                    nabavka.Rows.Add(sifra, nc, nc)
+                Next
+            End SyncLock
+            Dim ms As New IO.MemoryStream()
+            izlaz.WriteXml(ms, XmlWriteMode.WriteSchema)
+            Return New Dictionary(Of String, Object) From {{"", ms.ToArray()}, {"isZip", False}}
+        End If
+        ' A header's lines replaced by those sent (SnimiStaDT_SaBrisanjem: table DT, header ZagID): the kept lines of the header
+        ' go, each sent row is kept under a new id with the columns the kept lines have.
+        If op.Name = "SnimiStaDT_SaBrisanjem" Then
+            Dim dt = CType(ulaz("DT"), DataTable)
+            SyncLock _lock
+                Dim ds = Kept(firma, "Robno", True)
+                Dim stavke = RobnaTabela(ds, "tblRMSta")
+                For Each r In stavke.Select("RMZ_ID = " & CInt(ulaz("ZagID")))
+                    stavke.Rows.Remove(r)
+                Next
+                For Each r As DataRow In dt.Rows
+                    Dim n = stavke.NewRow()
+                    For Each c In dt.Columns.Cast(Of DataColumn)().Where(Function(x) stavke.Columns.Contains(x.ColumnName) AndAlso Not IsDBNull(r(x)))
+                        n(c.ColumnName) = r(c)
+                    Next
+                    n(0) = NajveciId(ds) + 1 : n("RMZ_ID") = CInt(ulaz("ZagID"))
+                    stavke.Rows.Add(n)
+                Next
+            End SyncLock
+            Return New Dictionary(Of String, Object) From {{"", ""}}
         End If
         If op.Contract <> "ICloudRM" OrElse Not RobnaBrisanja.Contains(op.Name) Then Return Nothing
         Dim niz = ulaz.Where(Function(p) {"xNiz", "ZagIDs", "nizID", "ZagID", "zagID", "Niz", "stavkaID"}.Contains(p.Key)).Select(Function(p) Convert.ToString(p.Value)).FirstOrDefault()

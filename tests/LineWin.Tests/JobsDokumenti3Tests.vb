@@ -30,6 +30,14 @@ Public Class JobsDokumenti3Tests
         ds.ReadXml(Path.Combine(folder, "SkladCijene_Stream.xml"))
         ds.Tables(0).Rows.Add(1, "KO", "0", "0", "0", "true", "true")
         ds.WriteXml(Path.Combine(folder, "SkladCijene_Stream.xml"), XmlWriteMode.IgnoreSchema)
+        ' The articles' group (ART_GRUPA 1), which the supplier orders' line wizard offers to choose by.
+        Dim g As New DataSet("GrupeArtikala")
+        Dim t = g.Tables.Add("tblArtGrupe")
+        For Each k In {"AGP_ID", "AGP_NAZIV", "AGP_Aktivno", "AGP_KATEGORIJA"}
+            t.Columns.Add(k)
+        Next
+        t.Rows.Add(1, "Namirnice", 1, "")
+        g.WriteXml(Path.Combine(folder, "GrupeArtikala.xml"), XmlWriteMode.IgnoreSchema)
         Return folder
     End Function
 
@@ -151,6 +159,62 @@ Public Class JobsDokumenti3Tests
             Dim nar = Dobavljaca(f)
             Sacekaj(10)
             Assert.Equal(0, nar.GVZag.RowCount)
+            ZatvoriPoruke(Sub() nar.Close())
+        End Using
+    End Sub
+
+    ' The supplier orders' line wizard (the order screen's "new line by wizard") on an order of K1 in warehouse 1 that
+    ' has A1 x 4: with nothing checked it warns; with the articles' group checked it lists the group's priced articles
+    ' (A1 with the ordered 4, A2); A2 given 6 and saved, the wizard closes and the screen reads A1 4 and A2 6 back.
+    <Fact>
+    Public Sub SupplierOrderLineWizardSavesTheGroupsArticlesQuantities()
+        D2("Sifre")
+        classArtikliKategorije.QueueGrupeArtikala(1)
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim nar = Dobavljaca(f)
+            Klik(nar.btnNovoZaglavlje)
+            D2("Unesi", nar.txtDobavljac, "K1")
+            nar.LookUpSkladista.EditValue = 1
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(nar.btnSnimiZag)))
+            Assert.True(SacekajDok(Function() nar.GVZag.RowCount = 1 AndAlso CInt(nar.GVZag.GetFocusedRowCellValue(nar.colRMZ_ID)) > 0))
+            Klik(nar.btnNovaStavka)
+            Assert.True(CBool(D2("Unesi", nar.txtSifra, "A1")))
+            nar.ceKolicina.EditValue = 4D
+            D2("Unesi", nar.ceKolicina, "4")
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(nar.btnSnimiSta)))
+            Assert.True(SacekajDok(Function() nar.GVSta.RowCount = 1 AndAlso CInt(nar.GVSta.GetRowCellValue(0, nar.colRMS_ID)) > 0))
+            Sacekaj(5)
+            D2("KlikStavke", nar.btnNovaStavkaWizard)
+            Dim w = f.MdiChildren.OfType(Of NarudzbeDobavWizardStaForm)().Single()
+            h = w.Handle
+            D2("Ucitana", w)
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(w.btnNext)))
+            Dim grupe = CType(GetType(NarudzbeDobavWizardStaForm).GetField("selektGrupe", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(w), GridCheckMarkSelection)
+            Assert.Equal(1, w.GVGrupe.RowCount)
+            grupe.SelectRow(0, True)
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(w.btnNext)))
+            Assert.Equal(2, w.GVArtikli.RowCount)
+            Dim kolicina = Function(s As String) CDec(w.GVArtikli.GetRowCellValue(w.GVArtikli.LocateByValue(0, w.colART_SIFRA, s), w.colRMS_IZLAZ))
+            Assert.Equal({4D, 0D}, {kolicina("A1"), kolicina("A2")})
+            w.GVArtikli.FocusedRowHandle = w.GVArtikli.LocateByValue(0, w.colART_SIFRA, "A2")
+            w.ceKolicina.EditValue = 6D
+            D2("Unesi", w.ceKolicina, "6")
+            Assert.Equal(6D, kolicina("A2"))
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(w.btnNext)))
+            Assert.DoesNotContain(w, f.MdiChildren)
+            Assert.True(SacekajDok(Function() nar.GVSta.RowCount = 2))
+            Sacekaj(5)
+            ZatvoriPoruke(Sub() nar.Close())
+        End Using
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim nar = Dobavljaca(f)
+            Assert.True(SacekajDok(Function() nar.GVZag.RowCount = 1 AndAlso nar.GVSta.RowCount = 2))
+            Dim stavke = Enumerable.Range(0, 2).OrderBy(Function(i) CStr(nar.GVSta.GetRowCellValue(i, nar.colRMS_SIFRA))).ToList()
+            Assert.Equal({"A1", "A2"}, stavke.Select(Function(i) CStr(nar.GVSta.GetRowCellValue(i, nar.colRMS_SIFRA))).ToArray())
+            Assert.Equal({4D, 6D}, stavke.Select(Function(i) CDec(nar.GVSta.GetRowCellValue(i, nar.colRMS_POS_UDIOZAVODA))).ToArray())
+            Sacekaj(5)
             ZatvoriPoruke(Sub() nar.Close())
         End Using
     End Sub
