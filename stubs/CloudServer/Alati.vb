@@ -199,12 +199,7 @@ Partial Public Class Store
                         t.Rows.Add(s("SCH_ID"), s("RMZ_ID"), s("job_id"), s("SCH_ENABLED"), r("RMZ_SKLADISTE"), "", Date.ParseExact(pocetak, "yyyyMMdd", Globalization.CultureInfo.InvariantCulture), NazivPartnera(firma, r("RMZ_PARTNER")))
                     Next
             End Select
-            Dim izlaz As New Dictionary(Of String, Object)
-            If op.ReturnType IsNot Nothing Then izlaz("") = Napravi(op.ReturnType, "Result", pogled, VrstaOperacije.Citanje, Nothing)
-            For Each p In op.Params.Where(Function(x) x.IsByRef)
-                izlaz(p.Name) = Napravi(p.Type, p.Name, pogled, VrstaOperacije.Citanje, Nothing, ulaz(p.Name))
-            Next
-            Return izlaz
+            Return Procitano(op, ulaz, pogled)
         End SyncLock
     End Function
 

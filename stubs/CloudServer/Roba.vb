@@ -119,12 +119,7 @@ Partial Public Class Store
                 Next
             End If
             pogled.Tables.Add(kopija)
-            Dim izlaz As New Dictionary(Of String, Object)
-            If op.ReturnType IsNot Nothing Then izlaz("") = Napravi(op.ReturnType, "Result", pogled, VrstaOperacije.Citanje, Nothing)
-            For Each p In op.Params.Where(Function(x) x.IsByRef)
-                izlaz(p.Name) = Napravi(p.Type, p.Name, pogled, VrstaOperacije.Citanje, Nothing, ulaz(p.Name))
-            Next
-            Return izlaz
+            Return Procitano(op, ulaz, pogled)
         End SyncLock
     End Function
 

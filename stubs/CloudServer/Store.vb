@@ -853,6 +853,16 @@ Partial Public Class Store
         Return kopija
     End Function
 
+    ''' <summary>The answer of a read worked out as the tables of pogled: the result and each ByRef argument.</summary>
+    Private Function Procitano(op As Operacija, ulaz As Dictionary(Of String, Object), pogled As DataSet) As Dictionary(Of String, Object)
+        Dim izlaz As New Dictionary(Of String, Object)
+        If op.ReturnType IsNot Nothing Then izlaz("") = Napravi(op.ReturnType, "Result", pogled, VrstaOperacije.Citanje, Nothing)
+        For Each p In op.Params.Where(Function(x) x.IsByRef)
+            izlaz(p.Name) = Napravi(p.Type, p.Name, pogled, VrstaOperacije.Citanje, Nothing, ulaz(p.Name))
+        Next
+        Return izlaz
+    End Function
+
     Private Function Napravi(t As Type, ime As String, pogled As DataSet, vrsta As VrstaOperacije, id As Object, Optional poslano As Object = Nothing) As Object
         If t Is GetType(String) Then
             ' ByRef messages stay empty on success; other ByRef strings keep what the caller sent.
