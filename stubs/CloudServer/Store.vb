@@ -158,6 +158,8 @@ Partial Public Class Store
         ' More goods inquiries from the same documents: min/max, best sellers, value cards, sales by partner, inventories' stock, material used (Upiti.vb).
         Dim upiti = Me.Upiti(op, firma, ulaz)
         If upiti IsNot Nothing Then Return upiti
+        ' The periodic inventories' list, lines and save, worked out from the same documents (Inventure.vb).
+        Dim inventure = Me.Inventure(op, firma, ulaz) : If inventure IsNot Nothing Then Return inventure
         ' The goods documents' deletes, a document made from an order and the rate import (Dokumenti.vb).
         Dim brisanje = Dokument(op, firma, ulaz)
         If brisanje IsNot Nothing Then Return brisanje
