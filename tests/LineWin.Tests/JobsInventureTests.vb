@@ -138,7 +138,6 @@ Public Class JobsInventureTests
             AddHandler t.Tick, Sub()
                                    Dim m = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal AndAlso TypeOf x IsNot NivelacijaServisiForm)
                                    If m IsNot Nothing Then
-                                       IO.File.AppendAllText("/tmp/mp2_trace.txt", "modal " & m.GetType().Name & " " & m.Text & vbLf)
                                        m.Close()
                                        poruke += 1
                                        Exit Sub
@@ -146,10 +145,20 @@ Public Class JobsInventureTests
                                    Dim d = Application.OpenForms.OfType(Of NivelacijaServisiForm)().FirstOrDefault()
                                    If d Is Nothing OrElse korak > 1 Then Exit Sub
                                    korak += 1
-                                   IO.File.AppendAllText("/tmp/mp2_trace.txt", "korak " & korak & vbLf)
                                    d.cboVrsta.SelectedIndex = If(korak = 1, 1, 0)
                                    d.memSifre.Text = ""
-                                   Klik(d.btnKreiraj)
+                                   ' The warning opens over the dialog: a timer of its own closes it (this tick waits in the click).
+                                   Using z As New Timer With {.Interval = 100}
+                                       AddHandler z.Tick, Sub()
+                                                              Dim w = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal AndAlso TypeOf x IsNot NivelacijaServisiForm)
+                                                              If w Is Nothing Then Exit Sub
+                                                              w.Close()
+                                                              poruke += 1
+                                                          End Sub
+                                       z.Start()
+                                       Klik(d.btnKreiraj)
+                                       z.Stop()
+                                   End Using
                                End Sub
             t.Start()
             otvori()
@@ -171,21 +180,16 @@ Public Class JobsInventureTests
         Using f As New MainForm
             Dim h = f.Handle
             Kalkulacija(f)
-            IO.File.AppendAllText("/tmp/mp2_trace.txt", "kalk" & vbLf)
             Dim p = Otvori(Of InventurePeriodicneForm)(f, f.rpMP, f.btnMPPeriodInventure)
             Ucitana(p)
             Assert.True(SacekajDok(Function() p.GCZag.DataSource IsNot Nothing))
             Assert.Equal(0, p.GVZag.RowCount)
-            IO.File.AppendAllText("/tmp/mp2_trace.txt", "otvorena " & p.GVZag.RowCount & vbLf)
             Assert.Equal(1, NovaInventura(Sub() Klik(p.btnNovoZaglavlje)))
-            IO.File.AppendAllText("/tmp/mp2_trace.txt", "nova " & p.GVZag.RowCount & " " & p.GVSta.RowCount & vbLf)
             Assert.True(SacekajDok(Function() p.GVZag.RowCount = 1 AndAlso p.GVSta.RowCount = 2))
             Assert.Equal({"A1|0|10|0|10|0|-10|-20", "A2|0|20|0|20|0|-20|-20"}, Enumerable.Range(0, 2).Select(Function(i) Red(p, i)).ToArray())
             p.GVSta.SetRowCellValue(0, "INV_STANJE", 8D)
             p.GVSta.SetRowCellValue(1, "INV_STANJE", 20D)
-            IO.File.AppendAllText("/tmp/mp2_trace.txt", "redovi" & vbLf)
             Assert.Equal(1, ZatvoriPoruke(Sub() Klik(p.btnSnimiSve)))
-            IO.File.AppendAllText("/tmp/mp2_trace.txt", "snimljeno" & vbLf)
             ZatvoriPoruke(Sub() p.Close())
             p.Dispose()
 
@@ -193,6 +197,28 @@ Public Class JobsInventureTests
             Ucitana(p)
             Assert.True(SacekajDok(Function() p.GVZag.RowCount = 1 AndAlso p.GVSta.RowCount = 2))
             Assert.Equal({"A1|0|10|0|10|8|-2|-4", "A2|0|20|0|20|20|0|0"}, Enumerable.Range(0, 2).Select(Function(i) Red(p, i)).ToArray())
+            ZatvoriPoruke(Sub() p.Close())
+            p.Dispose()
+        End Using
+    End Sub
+
+    ' btnMPStatistika (without the statistics licence: the goods-card pivot) on the retail store: its only warehouse is
+    ' store 2; with none ticked it warns; ticked, this year's lines are the retail calculation's A1 10 and A2 20 in.
+    <Fact>
+    Public Sub RetailStatisticsListTheStoresCardLines()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Kalkulacija(f)
+            Dim p = Otvori(Of KarticeRobnoPivot)(f, f.rpMP, f.btnMPStatistika)
+            Ucitana(p)
+            Assert.Equal("2", String.Join(",", Enumerable.Range(0, p.gvSkladista.RowCount).Select(Function(i) Convert.ToString(p.gvSkladista.GetRowCellValue(i, "SKL_ID")))))
+            p.gvSkladista.ClearSelection()
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(p.btnUcitaj)))
+            p.gvSkladista.SelectAll()
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(p.btnUcitaj)))
+            Dim redovi = Enumerable.Range(0, p.gvKartice.RowCount).Select(Function(i) String.Join("|", p.gvKartice.GetRowCellValue(i, "RMS_SIFRA"), p.gvKartice.GetRowCellValue(i, "VDNaziv"),
+                                                                                                    CDec(p.gvKartice.GetRowCellValue(i, "RMS_ULAZ")).ToString("0.##"), CDec(p.gvKartice.GetRowCellValue(i, "RMS_IZLAZ")).ToString("0.##"))).OrderBy(Function(x) x).ToArray()
+            Assert.Equal({"A1|62|10|0", "A2|62|20|0"}, redovi)
             ZatvoriPoruke(Sub() p.Close())
             p.Dispose()
         End Using
