@@ -21,7 +21,13 @@ Public Class JobsUpitiTests
         server.Start()
         GL_ROBNO = 1
         GL_PRO = 1
-        Ucitaj()
+        Try
+            Ucitaj()
+        Catch
+            ' A failed start leaves the port free for the next test.
+            Dispose()
+            Throw
+        End Try
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
