@@ -28,6 +28,46 @@ Partial Public Class Store
                 Dim knjiga As New DataSet("KnjigePDV")
                 knjiga.Tables.Add(KnjigaPDV(firma, Convert.ToString(ulaz("MyPosiljalac")), CInt(ulaz("zaGodinu")), CInt(ulaz("Vrsta"))))
                 Return New Dictionary(Of String, Object) From {{"", Zip.Spakuj(knjiga)}, {"isZip", True}, {"sMessage", ""}}
+            Case "PopulateGridNaloga_RobnoVN", "PopulateGridNaloga_Nalozi"
+                ' The posted goods orders of the year (Period " AND YEAR(GKM_DATNALOG) = <year>"): their kinds, or one kind's orders.
+                Dim godina = CInt(Text.RegularExpressions.Regex.Match(Convert.ToString(ulaz("Period")), "\d{4}").Value)
+                Dim nalozi = ProknjizenaZaglavlja(firma).Where(Function(z) CDate(z("RMZ_DATNALOG")).Year = godina)
+                Dim t As New DataTable("Nalozi")
+                t.Columns.Add("VN") : If op.Name = "PopulateGridNaloga_Nalozi" Then t.Columns.Add("NALOG") : t.Columns.Add("DATNALOG", GetType(Date))
+                For Each g In nalozi.Where(Function(z) op.Name = "PopulateGridNaloga_RobnoVN" OrElse Tekst(z, "RMZ_VN") = Convert.ToString(ulaz("VN"))).
+                              GroupBy(Function(z) If(op.Name = "PopulateGridNaloga_RobnoVN", Tekst(z, "RMZ_VN"), Tekst(z, "RMZ_VN") & "|" & Tekst(z, "RMZ_NALOG") & "|" & CDate(z("RMZ_DATNALOG")).ToString("s")))
+                    Dim z = g.First()
+                    If op.Name = "PopulateGridNaloga_RobnoVN" Then t.Rows.Add(Tekst(z, "RMZ_VN")) Else t.Rows.Add(Tekst(z, "RMZ_VN"), Tekst(z, "RMZ_NALOG"), CDate(z("RMZ_DATNALOG")))
+                Next
+                Dim ds As New DataSet("Nalozi")
+                ds.Tables.Add(t)
+                Return New Dictionary(Of String, Object) From {{"", ds}, {"sMessage", ""}}
+            Case "PovratNaloga_Grid", "PovratNaloga_Povrat"
+                ' The order's documents in the chosen warehouse (and of the number given); the take-back clears their marks
+                ' and removes the order's ledger lines made from them.
+                SyncLock _lock
+                    Dim dokumenti = ProknjizenaZaglavlja(firma).Where(Function(z) Tekst(z, "RMZ_VN") = Convert.ToString(ulaz("xVN")) AndAlso Tekst(z, "RMZ_NALOG") = Convert.ToString(ulaz("xNALOG")) AndAlso
+                                                                          CDate(z("RMZ_DATNALOG")).Date = CDate(ulaz("xDATNALOG")).Date AndAlso Tekst(z, "RMZ_SKLADISTE") = Convert.ToString(ulaz("xSkladiste")) AndAlso
+                                                                          (Convert.ToString(ulaz("BrojDokumentaZaPovrat")) = "" OrElse Tekst(z, "RMZ_DOK") = Convert.ToString(ulaz("BrojDokumentaZaPovrat")))).ToList()
+                    If op.Name = "PovratNaloga_Grid" Then
+                        Dim t = dokumenti.FirstOrDefault()?.Table.Clone()
+                        If t Is Nothing Then t = New DataTable("Dokumenti")
+                        For Each z In dokumenti
+                            t.ImportRow(z)
+                        Next
+                        Return Odgovor(op, New Dictionary(Of String, Object) From {{"XDT", t}, {"sOdgovor", ""}})
+                    End If
+                    Dim ids = dokumenti.Select(Function(z) CInt(z("RMZ_ID"))).ToList()
+                    Dim gk = Kept(firma, "GKStavke", True).Tables(0)
+                    For Each r In gk.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("GKM_VN")) = Convert.ToString(ulaz("xVN")) AndAlso Convert.ToString(x("GKM_NALOG")) = Convert.ToString(ulaz("xNALOG")) AndAlso
+                                                                       Not IsDBNull(x("GKM_VEZNIID")) AndAlso ids.Contains(CInt(x("GKM_VEZNIID")))).ToList()
+                        gk.Rows.Remove(r)
+                    Next
+                    For Each z In dokumenti
+                        z("RMZ_KNJIZENO") = 0 : z("RMZ_VN") = DBNull.Value : z("RMZ_NALOG") = DBNull.Value : z("RMZ_DATNALOG") = DBNull.Value
+                    Next
+                    Return Odgovor(op, New Dictionary(Of String, Object) From {{"SMessgae", ""}, {"odgovor", ids.Count}})
+                End SyncLock
             Case "PDVObrazac"
                 Return New Dictionary(Of String, Object) From {{"", PrijavaPDV(firma, CDate(ulaz("OdDat")), CDate(ulaz("DoDat")))}, {"OdDat", ulaz("OdDat")}, {"sMessage", ""}}
         End Select
@@ -39,6 +79,14 @@ Partial Public Class Store
         Dim ds = Kept(firma, porodica, False)
         If ds Is Nothing OrElse ds.Tables.Count = 0 Then Return Nothing
         Return ds.Tables(0).Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) kolona Is Nothing OrElse (r.Table.Columns.Contains(kolona) AndAlso Convert.ToString(r(kolona)) = Convert.ToString(vrijednost)))
+    End Function
+
+    ''' <summary>The kept goods headers marked as posted.</summary>
+    Private Function ProknjizenaZaglavlja(firma As String) As List(Of DataRow)
+        SyncLock _lock
+            Dim zaglavlja = RobnaTabela(Kept(firma, "Robno", True), "tblRMZag")
+            Return zaglavlja.Rows.Cast(Of DataRow)().Where(Function(z) z.Table.Columns.Contains("RMZ_KNJIZENO") AndAlso Not IsDBNull(z("RMZ_KNJIZENO")) AndAlso CBool(z("RMZ_KNJIZENO")) AndAlso Not IsDBNull(z("RMZ_DATNALOG"))).ToList()
+        End SyncLock
     End Function
 
     Private Shared Function Tekst(r As DataRow, kolona As String) As String

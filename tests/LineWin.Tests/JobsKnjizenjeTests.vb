@@ -25,7 +25,7 @@ Public Class JobsKnjizenjeTests
     ' What the invoices start from (as JobsFUTests): warehouse 1, the buyer K1, the buyers', income and output VAT
     ' accounts, two services with their income account, the tariff, the order type 10 and the company's record with its
     ' buyers' and output VAT accounts (the posting's settings), written as the server's seed (rows only).
-    Private Shared Function Podaci() As String
+    Friend Shared Function Podaci() As String
         Dim folder = Path.Combine(Path.GetTempPath(), "JobsKnjizenje_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         Dim pisi = Sub(porodica As String, tabela As String, kolone As String(), redovi As Object()())
@@ -61,7 +61,7 @@ Public Class JobsKnjizenjeTests
     End Function
 
     ''' <summary>Opens the screen from its ribbon item and runs its Load, which a shown main window's MDI child gets (the test's main window stays hidden).</summary>
-    Private Shared Function Pokreni(Of T As Form)(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As T
+    Friend Shared Function Pokreni(Of T As Form)(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As T
         Dim s = Otvori(Of T)(f, strana, komanda)
         GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(s, New Object() {EventArgs.Empty})
         Return s
@@ -78,7 +78,7 @@ Public Class JobsKnjizenjeTests
         If Not e.Cancel Then GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(polje, New Object() {EventArgs.Empty})
     End Sub
 
-    Private Shared Sub Sifre()
+    Friend Shared Sub Sifre()
         classPartneri.QueuePartneri(1) : classKonta.QueueKonta(1) : classObrJed.QueueObrJed(1) : classVrsteNaloga.QueueVrsteNaloga(1)
         classTarife.QueueTarife(1) : classArtikliKategorije.QueueGrupeArtikala(1) : classArtikal.QueueArtikli(1)
         classSklad.QueueSklad(1) : OsvjeziMojaFirma(gFirmaGUID)
@@ -87,7 +87,7 @@ Public Class JobsKnjizenjeTests
     End Sub
 
     ''' <summary>Runs the call, answers each message box it opens (yes to a question, else closes it); gives how many.</summary>
-    Private Shared Function Odgovori(ByVal poziv As Action) As Integer
+    Friend Shared Function Odgovori(ByVal poziv As Action) As Integer
         Dim n = 0
         Using t As New Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()
@@ -114,7 +114,7 @@ Public Class JobsKnjizenjeTests
     End Function
 
     ''' <summary>The wholesale invoices of the VP page (FaktureForm), with its Load raised and its list read.</summary>
-    Private Shared Function Fakture(ByVal f As MainForm) As FaktureForm
+    Friend Shared Function Fakture(ByVal f As MainForm) As FaktureForm
         Dim fak = Otvori(Of FaktureForm)(f, f.rpVP, f.btnVPFakture)
         Dim h = fak.Handle
         GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(fak, New Object() {EventArgs.Empty})
@@ -193,8 +193,50 @@ Public Class JobsKnjizenjeTests
         End Try
     End Function
 
+    ''' <summary>A wholesale invoice of K1 (A1 2 x 10, A2 3 x 5) saved on the VP page's invoices and posted from the list on order 10-2 (once warned without the number); the posted invoice leaves the list.</summary>
+    Friend Shared Sub ProknjizenaVPFaktura(ByVal f As MainForm)
+        Dim fak = Fakture(f)
+        Klik(fak.btnNovoZaglavlje)
+        Odgovori(Sub()
+                     Unesi(fak.txtKupac, "K1")
+                     Unesi(fak.txtKontoPar, "2110")
+                     Unesi(fak.txtObrJed, "1")
+                     Klik(fak.btnSnimiZag)
+                 End Sub)
+        Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID)) > 0))
+        Klik(fak.btnNovaStavka)
+        For Each s In {({"A1", 2D, 10D}), ({"A2", 3D, 5D})}
+            Odgovori(Sub()
+                         Unesi(fak.txtSifra, CStr(s(0)))
+                         Assert.True(SacekajDok(Function() IsNumeric(fak.lblSkladRaspolozivo.Text)))
+                         fak.ceKolicina.EditValue = s(1)
+                         Unesi(fak.ceKolicina, CStr(s(1)))
+                         fak.ceVPC.EditValue = s(2)
+                         Unesi(fak.ceVPC, CStr(s(2)))
+                     End Sub)
+            ' Sold over the (empty) stock: yes.
+            Odgovori(Sub() Klik(fak.btnSnimiSta))
+        Next
+        Assert.True(SacekajDok(Function() fak.GVSta.RowCount = 2 AndAlso Enumerable.Range(0, 2).All(Function(i) CInt(fak.GVSta.GetRowCellValue(i, fak.colRMS_ID)) > 0)))
+        Klik(fak.btnOtkaziSta)
+        Sacekaj(10)
+        ZatvoriPoruke(Sub() fak.Close())
+
+        fak = Fakture(f)
+        Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso fak.GVSta.RowCount = 2 AndAlso fak.btnKnjizi.Enabled))
+        Dim poruke = Proknjizi(Of KnjizenjeRobnoForm)(Sub() Klik(fak.btnKnjizi),
+                                                     Sub(d)
+                                                         d.lueVN.EditValue = "10"
+                                                         d.txtNalog.Text = "2"
+                                                     End Sub, Function(d) d.btnKnjizi)
+        Assert.Equal(1, poruke)
+        Assert.Equal(0, fak.GVZag.RowCount)
+        Sacekaj(10)
+        ZatvoriPoruke(Sub() fak.Close())
+    End Sub
+
     ''' <summary>A balance row as "account:debit/credit" of the period.</summary>
-    Private Shared Function Stanja(ByVal t As DataTable) As IEnumerable(Of String)
+    Friend Shared Function Stanja(ByVal t As DataTable) As IEnumerable(Of String)
         Dim n = Function(r As DataRow, k As String) CDec(r(k)).ToString("0.00", Globalization.CultureInfo.InvariantCulture)
         Return t.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("KONTO")) & ":" & n(r, "D2") & "/" & n(r, "P2")).OrderBy(Function(x) x)
     End Function
@@ -235,44 +277,7 @@ Public Class JobsKnjizenjeTests
         Try
             Using f As New MainForm
                 Dim h = f.Handle
-                Dim fak = Fakture(f)
-                Klik(fak.btnNovoZaglavlje)
-                Odgovori(Sub()
-                             Unesi(fak.txtKupac, "K1")
-                             Unesi(fak.txtKontoPar, "2110")
-                             Unesi(fak.txtObrJed, "1")
-                             Klik(fak.btnSnimiZag)
-                         End Sub)
-                Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID)) > 0))
-                Klik(fak.btnNovaStavka)
-                For Each s In {({"A1", 2D, 10D}), ({"A2", 3D, 5D})}
-                    Odgovori(Sub()
-                                 Unesi(fak.txtSifra, CStr(s(0)))
-                                 Assert.True(SacekajDok(Function() IsNumeric(fak.lblSkladRaspolozivo.Text)))
-                                 fak.ceKolicina.EditValue = s(1)
-                                 Unesi(fak.ceKolicina, CStr(s(1)))
-                                 fak.ceVPC.EditValue = s(2)
-                                 Unesi(fak.ceVPC, CStr(s(2)))
-                             End Sub)
-                    ' Sold over the (empty) stock: yes.
-                    Odgovori(Sub() Klik(fak.btnSnimiSta))
-                Next
-                Assert.True(SacekajDok(Function() fak.GVSta.RowCount = 2 AndAlso Enumerable.Range(0, 2).All(Function(i) CInt(fak.GVSta.GetRowCellValue(i, fak.colRMS_ID)) > 0)))
-                Klik(fak.btnOtkaziSta)
-                Sacekaj(10)
-                ZatvoriPoruke(Sub() fak.Close())
-
-                fak = Fakture(f)
-                Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso fak.GVSta.RowCount = 2 AndAlso fak.btnKnjizi.Enabled))
-                Dim poruke = Proknjizi(Of KnjizenjeRobnoForm)(Sub() Klik(fak.btnKnjizi),
-                                                             Sub(d)
-                                                                 d.lueVN.EditValue = "10"
-                                                                 d.txtNalog.Text = "2"
-                                                             End Sub, Function(d) d.btnKnjizi)
-                Assert.Equal(1, poruke)
-                Assert.Equal(0, fak.GVZag.RowCount)
-                Sacekaj(10)
-                ZatvoriPoruke(Sub() fak.Close())
+                ProknjizenaVPFaktura(f)
 
                 Dim b = Pokreni(Of GKBrutoBilansForm)(f, f.rpGK, f.GKBrutoBilans)
                 Try
