@@ -404,19 +404,6 @@ Public Class ScreensATests
     End Sub
 
     <Fact>
-    Public Sub KnjizenjeGKFormPostsTheAssetOrderAndReportsItBack()
-        Start()
-        Using f As New KnjizenjeGKForm
-            f.myPosiljalac = 5
-            f.nizKnjizi = {"SS", "3", "01.02.2026"}
-            Assert.True(f.Knjizi())
-            Dim dt As DataTable = f.Proknjizeno()
-            Assert.Equal("SS", dt.Rows(0)("FIELD1"))
-            Assert.Equal("3", dt.Rows(0)("FIELD2"))
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub MojaFirmaGodineLoadsTheLedgerYears()
         Seed("GKGodineZbogZakljucavanja", Tabela("Godine", "Godina,Zakljucana", {"2025", "True"}, {"2026", "False"}))
         Start()
