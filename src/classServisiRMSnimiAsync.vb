@@ -42,10 +42,13 @@ Public Class classServisiRMSnimiAsync
         Return client
     End Function
 
-    ''' <summary>The row alone in a table of its own columns, as the operations take it.</summary>
+    ''' <summary>
+    ''' The row alone in a table of its own columns, as the operations take it. A new row may still be detached (the
+    ''' form adds it to its table while this runs), and ImportRow does not take a detached row: its values are copied.
+    ''' </summary>
     Private Shared Function JedanRed(ByVal dRow As DataRow) As DataTable
         Dim dt As DataTable = dRow.Table.Clone
-        dt.ImportRow(dRow)
+        If dRow.RowState = DataRowState.Detached Then dt.Rows.Add(dRow.ItemArray) Else dt.ImportRow(dRow)
         Return dt
     End Function
 
@@ -56,10 +59,15 @@ Public Class classServisiRMSnimiAsync
 
     ''' <summary>Hands the outcome to the form's SnimiZagEnd (Zaglavlje) or SnimiStaEnd.</summary>
     Private Sub Javi(ByVal Zaglavlje As Boolean, ByVal OldID As Integer, ByVal NewID As Integer, ByVal Poruka As String)
-        If _clientApp Is Nothing Then Exit Sub
+        ' A screen closed before the answer came hears nothing.
+        If _clientApp Is Nothing OrElse _clientApp.IsDisposed Then Exit Sub
         ' The forms declare their SnimiZagEnd/SnimiStaEnd Friend, which a late-bound call does not reach.
         Dim metoda = _clientApp.GetType().GetMethod(If(Zaglavlje, "SnimiZagEnd", "SnimiStaEnd"), Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
-        _clientApp.Invoke(New MethodInvoker(Sub() metoda.Invoke(_clientApp, New Object() {OldID, NewID, Poruka})))
+        Try
+            _clientApp.Invoke(New MethodInvoker(Sub() metoda.Invoke(_clientApp, New Object() {OldID, NewID, Poruka})))
+        Catch ex As Exception When TypeOf ex Is ObjectDisposedException OrElse TypeOf ex Is InvalidOperationException
+            ' closed while the answer was handed on
+        End Try
     End Sub
 
     ''' <summary>

@@ -318,6 +318,7 @@ Public Class JobsAlatiTests
                     n.ceKolicina.EditValue = st(1)
                     poruke = TekstoviPoruka(Sub() Klik(n.btnSnimiSta))
                     Assert.True(poruke.Count = 0, String.Join(Environment.NewLine, poruke))
+                    Assert.True(SacekajDok(Function() Enumerable.Range(0, n.GVSta.RowCount).All(Function(i) CInt(n.GVSta.GetRowCellValue(i, n.colNOS_ID)) > 0)))
                 Next
                 Klik(n.btnOtkaziSta)
                 Sacekaj(10)
