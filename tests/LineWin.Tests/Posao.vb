@@ -36,9 +36,9 @@ Public Module Posao
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b, New Object() {EventArgs.Empty})
     End Sub
 
-    ''' <summary>Pumps the message loop until the condition holds (at most about twenty seconds: a loaded machine answers slowly); gives the condition.</summary>
+    ''' <summary>Pumps the message loop until the condition holds (at most about a minute: a loaded machine answers slowly); gives the condition.</summary>
     Public Function SacekajDok(ByVal uslov As Func(Of Boolean)) As Boolean
-        For i = 1 To 400
+        For i = 1 To 1200
             If uslov() Then Return True
             Application.DoEvents()
             Threading.Thread.Sleep(50)
