@@ -26,7 +26,7 @@ Public Class JobsDokumenti2Tests
     ' What the orders start from and the program has no save of (SkladForm only lists the warehouses): a
     ' wholesale (1), a retail (2) and a production (3) warehouse with the signed-in user's right on each, the
     ' company's record (its currency), the tariff and a unit; written as the server's seed (rows only).
-    Private Shared Function Podaci() As String
+    Friend Shared Function Podaci() As String
         Dim folder = Path.Combine(Path.GetTempPath(), "JobsDokumenti2_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         Dim pisi = Sub(porodica As String, tabela As String, kolone As String(), redovi As Object()())
@@ -59,7 +59,7 @@ Public Class JobsDokumenti2Tests
     End Function
 
     ' The buyer, the buyers' account and the two articles, saved through the program's own code-list saves.
-    Private Shared Sub Sifre()
+    Friend Shared Sub Sifre()
         OsvjeziMojaFirma(gFirmaGUID)
         classSklad.QueueSklad(1)
         classSklad.QueueSkladUserRights(1)
@@ -96,13 +96,13 @@ Public Class JobsDokumenti2Tests
     End Sub
 
     ' The screen's Load as Windows Forms raises it when the (here hidden) main window shows its MDI child.
-    Private Shared Sub Ucitana(ByVal forma As Form)
+    Friend Shared Sub Ucitana(ByVal forma As Form)
         GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(forma, New Object() {EventArgs.Empty})
         Sacekaj(5)
     End Sub
 
     ' A field as a person fills it: the text, then leaving the field (Validating, Validated).
-    Private Shared Function Unesi(ByVal polje As Control, ByVal tekst As String) As Boolean
+    Friend Shared Function Unesi(ByVal polje As Control, ByVal tekst As String) As Boolean
         polje.Text = tekst
         Dim e As New CancelEventArgs()
         GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(polje, New Object() {e})
@@ -111,7 +111,7 @@ Public Class JobsDokumenti2Tests
     End Function
 
     ''' <summary>Runs the call, answers each message box it opens (yes to a question, else closes it) and gives their texts.</summary>
-    Private Shared Function Tekstovi(ByVal poziv As Action) As List(Of String)
+    Friend Shared Function Tekstovi(ByVal poziv As Action) As List(Of String)
         Dim lista As New List(Of String)
         Using t As New Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()
@@ -137,7 +137,7 @@ Public Class JobsDokumenti2Tests
         Next
     End Function
 
-    Private Shared Function Kupaca(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As RMNarudzbeKupacaForm
+    Friend Shared Function Kupaca(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As RMNarudzbeKupacaForm
         Dim nar = Otvori(Of RMNarudzbeKupacaForm)(f, strana, komanda)
         Dim h = nar.Handle
         Ucitana(nar)
@@ -145,11 +145,11 @@ Public Class JobsDokumenti2Tests
         Return nar
     End Function
 
-    Private Shared Sub KlikStavke(ByVal item As DevExpress.XtraBars.BarItem)
+    Friend Shared Sub KlikStavke(ByVal item As DevExpress.XtraBars.BarItem)
         GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, New Object() {Nothing})
     End Sub
 
-    Private Shared Sub Tipka(ByVal view As DevExpress.XtraGrid.Views.Base.BaseView, ByVal tipka As Keys)
+    Friend Shared Sub Tipka(ByVal view As DevExpress.XtraGrid.Views.Base.BaseView, ByVal tipka As Keys)
         GetType(DevExpress.XtraGrid.Views.Base.BaseView).GetMethod("OnHostKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.FlattenHierarchy) _
             .Invoke(view, New Object() {New KeyEventArgs(tipka)})
     End Sub
@@ -189,7 +189,7 @@ Public Class JobsDokumenti2Tests
     End Sub
 
     ' A customer order of K1 on the VP page with two lines (A1 x 2, A2 x 3), saved through the order screen; gives its id.
-    Private Shared Function Narudzba() As Integer
+    Friend Shared Function Narudzba() As Integer
         Using f As New MainForm
             Dim h = f.Handle
             Dim nar = Kupaca(f, f.rpVP, f.btnVPNarudzbeKupaca)
@@ -421,20 +421,19 @@ Public Class JobsDokumenti2Tests
         Sifre()
         Dim staro = {GL_PRO, GL_ROBNO}
         GL_PRO = 1 : GL_ROBNO = 1
-        Dim pro = Function(ime As String) GetType(JobsProizvodnjaTests).GetMethod(ime, BindingFlags.NonPublic Or BindingFlags.Static)
         Try
             Using f As New MainForm
                 Dim h = f.Handle
                 Dim r = Otvori(Of RadniNalogForm)(f, f.rpPRO, f.btnPRORadniNalozi)
                 Ucitana(r)
-                Assert.True(CBool(pro("Ucitan").Invoke(Nothing, {r})))
+                Assert.True(JobsProizvodnjaTests.Ucitan(r))
                 ZatvoriPoruke(Sub() Klik(r.btnNovoZaglavlje))
                 r.LookUpSkladistaNa.EditValue = 3S
                 For Each p In {({"A1", 10D}), ({"A2", 5D})}
-                    Assert.Equal(1, CInt(pro("Proizvodi").Invoke(Nothing, {CType(Sub() Klik(r.btnNoviArtikal), Action), p(0), p(1)})))
+                    Assert.Equal(1, JobsProizvodnjaTests.Proizvodi(Sub() Klik(r.btnNoviArtikal), CStr(p(0)), CDec(p(1))))
                 Next
                 r.txtBroj.Text = "1"
-                Assert.True(CBool(pro("Ucitan").Invoke(Nothing, {r})))
+                Assert.True(JobsProizvodnjaTests.Ucitan(r))
                 Assert.Equal(0, ZatvoriPoruke(Sub() Klik(r.btnSnimiZag)))
                 Assert.True(SacekajDok(Function() r.GVZag.RowCount = 1 AndAlso CInt(r.GVZag.GetFocusedRowCellValue(r.colRMZ_ID)) > 0))
                 Assert.True(SacekajDok(Function() r.LookUpZaSifru.Properties.DataSource IsNot Nothing AndAlso CType(r.LookUpZaSifru.Properties.DataSource, DataTable).Rows.Count = 2))

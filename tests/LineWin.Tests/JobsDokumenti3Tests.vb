@@ -25,7 +25,7 @@ Public Class JobsDokumenti3Tests
     ' JobsDokumenti2Tests' seed, with the credit note's article KO priced in the wholesale warehouse (the credit note's
     ' line takes its code from the price list).
     Private Shared Function Podaci() As String
-        Dim folder = CStr(D2("Podaci"))
+        Dim folder = JobsDokumenti2Tests.Podaci()
         Dim ds As New DataSet()
         ds.ReadXml(Path.Combine(folder, "SkladCijene_Stream.xml"))
         ds.Tables(0).Rows.Add(1, "KO", "0", "0", "0", "true", "true")
@@ -41,23 +41,10 @@ Public Class JobsDokumenti3Tests
         Return folder
     End Function
 
-    ' One of JobsDokumenti2Tests' helpers.
-    Private Shared Function D2(ByVal ime As String, ParamArray argumenti As Object()) As Object
-        Return GetType(JobsDokumenti2Tests).GetMethod(ime, BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, argumenti)
-    End Function
-
-    Private Shared Function Tekstovi(ByVal poziv As Action) As List(Of String)
-        Return CType(D2("Tekstovi", poziv), List(Of String))
-    End Function
-
-    Private Shared Sub Tipka(ByVal view As DevExpress.XtraGrid.Views.Base.BaseView, ByVal tipka As Keys)
-        D2("Tipka", view, tipka)
-    End Sub
-
     Private Shared Function Prijenosnice(ByVal f As MainForm) As PrijenosniceForm
         Dim p = Otvori(Of PrijenosniceForm)(f, f.rpVP, f.btnVPPrijenosnice)
         Dim h = p.Handle
-        D2("Ucitana", p)
+        JobsDokumenti2Tests.Ucitana(p)
         Assert.True(SacekajDok(Function() p.GCZag.DataSource IsNot Nothing))
         Return p
     End Function
@@ -66,13 +53,13 @@ Public Class JobsDokumenti3Tests
     ' deletes A2 after the question, on the headers' grid the transfer; a new screen reads back one line, then none.
     <Fact>
     Public Sub TransferDeletesALineThenItself()
-        D2("Sifre")
-        D2("Narudzba")
+        JobsDokumenti2Tests.Sifre()
+        JobsDokumenti2Tests.Narudzba()
         Using f As New MainForm
             Dim h = f.Handle
-            Dim nar = CType(D2("Kupaca", f, f.rpVP, f.btnVPNarudzbeKupaca), RMNarudzbeKupacaForm)
+            Dim nar = JobsDokumenti2Tests.Kupaca(f, f.rpVP, f.btnVPNarudzbeKupaca)
             Assert.True(SacekajDok(Function() nar.GVZag.RowCount = 1 AndAlso nar.GVSta.RowCount = 2))
-            Assert.Equal(0, ZatvoriPoruke(Sub() D2("KlikStavke", nar.btnServisPrijenosnica)))
+            Assert.Equal(0, ZatvoriPoruke(Sub() JobsDokumenti2Tests.KlikStavke(nar.btnServisPrijenosnica)))
             ZatvoriPoruke(Sub() nar.Close())
             Dim p = Prijenosnice(f)
             Assert.True(SacekajDok(Function() p.GVZag.RowCount = 1 AndAlso p.GVSta.RowCount = 2))
@@ -80,7 +67,7 @@ Public Class JobsDokumenti3Tests
             p.GVSta.ClearSelection()
             p.GVSta.FocusedRowHandle = a2
             p.GVSta.SelectRow(a2)
-            Assert.Single(Tekstovi(Sub() Tipka(p.GVSta, Keys.Delete)))
+            Assert.Single(JobsDokumenti2Tests.Tekstovi(Sub() JobsDokumenti2Tests.Tipka(p.GVSta, Keys.Delete)))
             Assert.Equal(1, p.GVSta.RowCount)
             Sacekaj(5)
             ZatvoriPoruke(Sub() p.Close())
@@ -92,7 +79,7 @@ Public Class JobsDokumenti3Tests
             Sacekaj(5)
             Assert.Equal("A1", p.GVSta.GetRowCellValue(0, p.colRMS_SIFRA))
             p.GVZag.SelectRow(p.GVZag.FocusedRowHandle)
-            Assert.Single(Tekstovi(Sub() Tipka(p.GVZag, Keys.Delete)))
+            Assert.Single(JobsDokumenti2Tests.Tekstovi(Sub() JobsDokumenti2Tests.Tipka(p.GVZag, Keys.Delete)))
             Assert.Equal(0, p.GVZag.RowCount)
             Sacekaj(5)
             ZatvoriPoruke(Sub() p.Close())
@@ -109,7 +96,7 @@ Public Class JobsDokumenti3Tests
     Private Shared Function Dobavljaca(ByVal f As MainForm) As NarudzbeDobavForm
         Dim nar = Otvori(Of NarudzbeDobavForm)(f, f.rpVP, f.btnVPNaruzbeDobavljaca)
         Dim h = nar.Handle
-        D2("Ucitana", nar)
+        JobsDokumenti2Tests.Ucitana(nar)
         Assert.True(SacekajDok(Function() nar.GCZag.DataSource IsNot Nothing))
         Return nar
     End Function
@@ -119,26 +106,26 @@ Public Class JobsDokumenti3Tests
     ' reads back one line, then no order.
     <Fact>
     Public Sub SupplierOrderDeletesALineThenTheOrder()
-        D2("Sifre")
+        JobsDokumenti2Tests.Sifre()
         Using f As New MainForm
             Dim h = f.Handle
             Dim nar = Dobavljaca(f)
             Klik(nar.btnNovoZaglavlje)
-            D2("Unesi", nar.txtDobavljac, "K1")
+            JobsDokumenti2Tests.Unesi(nar.txtDobavljac, "K1")
             nar.LookUpSkladista.EditValue = 1
             Assert.Equal(0, ZatvoriPoruke(Sub() Klik(nar.btnSnimiZag)))
             Assert.True(SacekajDok(Function() nar.GVZag.RowCount = 1 AndAlso CInt(nar.GVZag.GetFocusedRowCellValue(nar.colRMZ_ID)) > 0))
             For Each s In {({"A1", 4D}), ({"A2", 6D})}
                 Klik(nar.btnNovaStavka)
-                Assert.True(CBool(D2("Unesi", nar.txtSifra, CStr(s(0)))))
+                Assert.True(JobsDokumenti2Tests.Unesi(nar.txtSifra, CStr(s(0))))
                 nar.ceKolicina.EditValue = s(1)
-                D2("Unesi", nar.ceKolicina, CStr(s(1)))
+                JobsDokumenti2Tests.Unesi(nar.ceKolicina, CStr(s(1)))
                 Assert.Equal(0, ZatvoriPoruke(Sub() Klik(nar.btnSnimiSta)))
             Next
             Assert.True(SacekajDok(Function() nar.GVSta.RowCount = 2 AndAlso Enumerable.Range(0, 2).All(Function(i) CInt(nar.GVSta.GetRowCellValue(i, nar.colRMS_ID)) > 0)))
             Dim a2 = nar.GVSta.LocateByValue(0, nar.colRMS_SIFRA, "A2")
             nar.GVSta.FocusedRowHandle = a2
-            Assert.Single(Tekstovi(Sub() Tipka(nar.GVSta, Keys.Delete)))
+            Assert.Single(JobsDokumenti2Tests.Tekstovi(Sub() JobsDokumenti2Tests.Tipka(nar.GVSta, Keys.Delete)))
             Assert.Equal(1, nar.GVSta.RowCount)
             Sacekaj(5)
             ZatvoriPoruke(Sub() nar.Close())
@@ -149,7 +136,7 @@ Public Class JobsDokumenti3Tests
             Assert.True(SacekajDok(Function() nar.GVZag.RowCount = 1 AndAlso nar.GVSta.RowCount = 1))
             Sacekaj(5)
             Assert.Equal("A1", nar.GVSta.GetRowCellValue(0, nar.colRMS_SIFRA))
-            Assert.Single(Tekstovi(Sub() Tipka(nar.GVZag, Keys.Delete)))
+            Assert.Single(JobsDokumenti2Tests.Tekstovi(Sub() JobsDokumenti2Tests.Tipka(nar.GVZag, Keys.Delete)))
             Assert.Equal(0, nar.GVZag.RowCount)
             Sacekaj(5)
             ZatvoriPoruke(Sub() nar.Close())
@@ -168,27 +155,27 @@ Public Class JobsDokumenti3Tests
     ' (A1 with the ordered 4, A2); A2 given 6 and saved, the wizard closes and the screen reads A1 4 and A2 6 back.
     <Fact>
     Public Sub SupplierOrderLineWizardSavesTheGroupsArticlesQuantities()
-        D2("Sifre")
+        JobsDokumenti2Tests.Sifre()
         classArtikliKategorije.QueueGrupeArtikala(1)
         Using f As New MainForm
             Dim h = f.Handle
             Dim nar = Dobavljaca(f)
             Klik(nar.btnNovoZaglavlje)
-            D2("Unesi", nar.txtDobavljac, "K1")
+            JobsDokumenti2Tests.Unesi(nar.txtDobavljac, "K1")
             nar.LookUpSkladista.EditValue = 1
             Assert.Equal(0, ZatvoriPoruke(Sub() Klik(nar.btnSnimiZag)))
             Assert.True(SacekajDok(Function() nar.GVZag.RowCount = 1 AndAlso CInt(nar.GVZag.GetFocusedRowCellValue(nar.colRMZ_ID)) > 0))
             Klik(nar.btnNovaStavka)
-            Assert.True(CBool(D2("Unesi", nar.txtSifra, "A1")))
+            Assert.True(JobsDokumenti2Tests.Unesi(nar.txtSifra, "A1"))
             nar.ceKolicina.EditValue = 4D
-            D2("Unesi", nar.ceKolicina, "4")
+            JobsDokumenti2Tests.Unesi(nar.ceKolicina, "4")
             Assert.Equal(0, ZatvoriPoruke(Sub() Klik(nar.btnSnimiSta)))
             Assert.True(SacekajDok(Function() nar.GVSta.RowCount = 1 AndAlso CInt(nar.GVSta.GetRowCellValue(0, nar.colRMS_ID)) > 0))
             Sacekaj(5)
-            D2("KlikStavke", nar.btnNovaStavkaWizard)
+            JobsDokumenti2Tests.KlikStavke(nar.btnNovaStavkaWizard)
             Dim w = f.MdiChildren.OfType(Of NarudzbeDobavWizardStaForm)().Single()
             h = w.Handle
-            D2("Ucitana", w)
+            JobsDokumenti2Tests.Ucitana(w)
             Assert.Equal(1, ZatvoriPoruke(Sub() Klik(w.btnNext)))
             Dim grupe = CType(GetType(NarudzbeDobavWizardStaForm).GetField("selektGrupe", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(w), GridCheckMarkSelection)
             Assert.Equal(1, w.GVGrupe.RowCount)
@@ -199,7 +186,7 @@ Public Class JobsDokumenti3Tests
             Assert.Equal({4D, 0D}, {kolicina("A1"), kolicina("A2")})
             w.GVArtikli.FocusedRowHandle = w.GVArtikli.LocateByValue(0, w.colART_SIFRA, "A2")
             w.ceKolicina.EditValue = 6D
-            D2("Unesi", w.ceKolicina, "6")
+            JobsDokumenti2Tests.Unesi(w.ceKolicina, "6")
             Assert.Equal(6D, kolicina("A2"))
             Assert.Equal(0, ZatvoriPoruke(Sub() Klik(w.btnNext)))
             Assert.DoesNotContain(w, f.MdiChildren)
@@ -225,25 +212,25 @@ Public Class JobsDokumenti3Tests
     ' in the wholesale warehouse (the VP supplier orders' screen) reads it back.
     <Fact>
     Public Sub CreditNoteOfAnInvoiceIsADocumentWithOneLineOfItsTotal()
-        D2("Sifre")
+        JobsDokumenti2Tests.Sifre()
         Using c As New classArtikal
             Dim r = classArtikal.cacheArtikli.NewRow()
             r("ART_SIFRA") = "KO" : r("ART_NAZIV") = "Knjizno odobrenje" : r("ART_JM") = "kom" : r("ART_GRUPA") = 1 : r("ART_TARIFA") = "E" : r("ART_VRSTA") = 0 : r("ART_AKTIVNO") = True
             c.Snimi(r)
         End Using
         classArtikal.QueueArtikli(1)
-        D2("Narudzba")
+        JobsDokumenti2Tests.Narudzba()
         Using f As New MainForm
             Dim h = f.Handle
-            Dim nar = CType(D2("Kupaca", f, f.rpVP, f.btnVPNarudzbeKupaca), RMNarudzbeKupacaForm)
+            Dim nar = JobsDokumenti2Tests.Kupaca(f, f.rpVP, f.btnVPNarudzbeKupaca)
             Assert.True(SacekajDok(Function() nar.GVZag.RowCount = 1 AndAlso nar.GVSta.RowCount = 2))
-            Assert.Equal(0, ZatvoriPoruke(Sub() D2("KlikStavke", nar.btnServisFaktura)))
+            Assert.Equal(0, ZatvoriPoruke(Sub() JobsDokumenti2Tests.KlikStavke(nar.btnServisFaktura)))
             ZatvoriPoruke(Sub() nar.Close())
             Dim fak = Otvori(Of FaktureForm)(f, f.rpVP, f.btnVPFakture)
             h = fak.Handle
-            D2("Ucitana", fak)
+            JobsDokumenti2Tests.Ucitana(fak)
             Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso fak.GVSta.RowCount = 2))
-            Assert.Empty(Tekstovi(Sub() fak.cm_KreirajKO.PerformClick()))
+            Assert.Empty(JobsDokumenti2Tests.Tekstovi(Sub() fak.cm_KreirajKO.PerformClick()))
             Sacekaj(10)
             ZatvoriPoruke(Sub() fak.Close())
             ' Kind 11 in the wholesale warehouse is what the VP supplier orders' screen lists.

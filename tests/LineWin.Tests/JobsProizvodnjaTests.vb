@@ -101,14 +101,14 @@ Public Class JobsProizvodnjaTests
     End Function
 
     ' The screen's header list as its last load left it (the load runs on a thread of its own and binds on the screen's).
-    Private Shared Function Ucitan(ByVal forma As Form) As Boolean
+    Friend Shared Function Ucitan(ByVal forma As Form) As Boolean
         Dim polje = Function(ime As String) forma.GetType().GetField(ime, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(forma)
         Dim grid = CType(forma.GetType().GetField("_GCZag", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(forma), DevExpress.XtraGrid.GridControl)
         Return SacekajDok(Function() polje("dtZag") IsNot Nothing AndAlso grid.DataSource Is polje("dtZag") AndAlso (polje("populateThread") Is Nothing OrElse Not CType(polje("populateThread"), Threading.Thread).IsAlive))
     End Function
 
     ' The product dialog a work order opens (modal): each code and quantity typed, then its save.
-    Private Shared Function Proizvodi(ByVal otvori As Action, ByVal sifra As String, ByVal kolicina As Decimal) As Integer
+    Friend Shared Function Proizvodi(ByVal otvori As Action, ByVal sifra As String, ByVal kolicina As Decimal) As Integer
         Dim upisano = 0
         Using t As New Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()
