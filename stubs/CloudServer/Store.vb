@@ -179,6 +179,8 @@ Partial Public Class Store
         If servisni IsNot Nothing Then Return servisni
         ' The ledger's lines (CloudGK): SnimiStavku keeps them and PopulateGrid reads the same family.
         If op.Contract = "ICloudGK" AndAlso {"SnimiStavku", "PopulateGrid"}.Contains(op.Name) Then porodica = "GKStavke"
+        ' The due documents, the compensations and the cessions, from the kept lines (Zatvaranja.vb).
+        Dim zatvaranje = Zatvaranja(op, firma, ulaz) : If zatvaranje IsNot Nothing Then Return zatvaranje
         ' The answers below come from the kept lines; while none are kept, these operations are answered as any other.
         Dim gk = If(op.Contract = "ICloudGK", Kept(firma, "GKStavke", False), Nothing)
         If gk IsNot Nothing AndAlso gk.Tables.Count > 0 AndAlso gk.Tables(0).Rows.Count > 0 Then

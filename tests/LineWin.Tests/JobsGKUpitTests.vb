@@ -20,7 +20,7 @@ Public Class JobsGKUpitTests
     End Sub
 
     ''' <summary>Clicks the command and gives the MDI screen it opened, with its Load raised (under Mono an MDI child of a main window that is not shown never gets it).</summary>
-    Private Shared Function Prikazi(Of T As Form)(ByVal f As MainForm, ByVal komanda As Object) As T
+    Friend Shared Function Prikazi(Of T As Form)(ByVal f As MainForm, ByVal komanda As Object) As T
         Dim forma = Otvori(Of T)(f, f.rpGK, komanda)
         GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(forma, New Object() {EventArgs.Empty})
         Return forma
@@ -35,7 +35,7 @@ Public Class JobsGKUpitTests
     End Sub
 
     ''' <summary>Runs the call and closes each message box it opens (the newest first); gives their texts.</summary>
-    Private Shared Function PorukeOd(ByVal poziv As Action) As List(Of String)
+    Friend Shared Function PorukeOd(ByVal poziv As Action) As List(Of String)
         Dim tekstovi As New List(Of String)
         Dim zatvoreni As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
         Using t As New Timer With {.Interval = 100}
@@ -63,7 +63,7 @@ Public Class JobsGKUpitTests
 
     Private Shared ReadOnly Godina As Integer = Now.Year
     ''' <summary>The accounts (code, name, type: 151 cash, 152 customers, 153 suppliers, 154 other partners) saved through classKonta.Snimi.</summary>
-    Private Shared Sub Konta(ParamArray konta As String()())
+    Friend Shared Sub Konta(ParamArray konta As String()())
         classKonta.QueueKonta(1)
         For Each k In konta
             If classKonta.cacheKonta.Rows.Find(k(0)) IsNot Nothing Then Continue For
@@ -78,7 +78,7 @@ Public Class JobsGKUpitTests
     End Sub
 
     ''' <summary>Ledger lines (VN, order, year, month, day, account, partner, partner's name, debit, credit[, cost centre, its name]) posted through the journal's own synchronous save.</summary>
-    Private Shared Sub Knjizi(ParamArray stavke As String()())
+    Friend Shared Sub Knjizi(ParamArray stavke As String()())
         classGKDnevni.cachoGKMaster_CreateStructure()
         Dim t = classGKDnevni.cachoGKMaster.Clone()
         For Each s In stavke
@@ -100,7 +100,7 @@ Public Class JobsGKUpitTests
         Next
     End Sub
 
-    Private Shared ReadOnly G As String = CStr(Now.Year)
+    Friend Shared ReadOnly G As String = CStr(Now.Year)
 
     ''' <summary>
     ''' The accounts 2110 (customers), 4320 (suppliers), 2400 (other partners), 5010 and 6110, the partners P1, P2, P3
@@ -108,7 +108,7 @@ Public Class JobsGKUpitTests
     ''' 120), 10-3 on 1 March (2110 P1 300, 2110 P2 200 / 6110 500), 10-4 on 10 March (5010 150 / 4320 P1 150: P1 is
     ''' customer and supplier).
     ''' </summary>
-    Private Shared Sub NaloziSPartnerima()
+    Friend Shared Sub NaloziSPartnerima()
         Konta({"2110", "Kupci u zemlji", "152"}, {"4320", "Dobavljaci u zemlji", "153"}, {"2400", "Ostala potrazivanja", "154"}, {"5010", "Troskovi materijala", ""}, {"6110", "Prihodi od prodaje", ""})
         classPartneri.QueuePartneri(1)
         For Each p In {({"P1", "Kupac Jedan"}), ({"P2", "Kupac Dva"}), ({"P3", "Ostali Tri"})}
@@ -183,7 +183,7 @@ Public Class JobsGKUpitTests
     End Sub
 
     ''' <summary>A balance row as "code:D1/P1:D2/P2:S3" (before the period, in it, the final saldo).</summary>
-    Private Shared Function Stanja(ByVal t As DataTable) As IEnumerable(Of String)
+    Friend Shared Function Stanja(ByVal t As DataTable) As IEnumerable(Of String)
         Dim n = Function(r As DataRow, k As String) CDec(r(k)).ToString("0", Globalization.CultureInfo.InvariantCulture)
         Return t.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("KONTO")) & ":" & n(r, "D1") & "/" & n(r, "P1") & ":" & n(r, "D2") & "/" & n(r, "P2") & ":" & n(r, "S3")).OrderBy(Function(x) x)
     End Function
