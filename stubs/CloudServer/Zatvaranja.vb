@@ -1,7 +1,8 @@
 ' Stand-in cloud server: the closing of partners' documents, computed from the ledger lines the program posted (family
 ' GKStavke, account types from the saved account plan: 152 customers, 153 suppliers): the due receivables by document
 ' (DospPotDok ...), the compensations (Kompenzacije_*, kept as family Kompenzacije) and the compensation order
-' (GK_KompenzacijskiNalog), the cessions (Cesije_*, kept as family Cesije) and their posting.
+' (GK_KompenzacijskiNalog), the cessions (Cesije_*, kept as family Cesije) and their posting; the yearly forms' data
+' (GK_GodisnjiObrasci_Load/_Snimi) and the crafts' check of the posted lines (Obrt_PopulateGrid, Obrt_Update).
 Partial Public Class Store
 
     ''' <summary>A partner's document on one account: the invoice's amount and what the other side closed of it.</summary>
@@ -297,6 +298,45 @@ Partial Public Class Store
                     Next
                 End SyncLock
                 Return New Dictionary(Of String, Object) From {{"", ""}}
+
+            ' The yearly forms' data (GKGodisnjiObrasciForm): one row a firm, each save replaces it; before the first save
+            ' a blank row of the columns the screen reads and writes.
+            Case "GK_GodisnjiObrasci_Load", "GK_GodisnjiObrasci_Snimi"
+                SyncLock _lock
+                    Dim ds = Kept(firma, "GodisnjiObrasci", True)
+                    If op.Name.EndsWith("Snimi") Then
+                        ds.Clear() : ds.Tables.Clear()
+                        ds.Tables.Add(CType(ulaz("xDS"), DataSet).Tables(0).Copy())
+                        Return New Dictionary(Of String, Object) From {{"", True}}
+                    End If
+                    If ds.Tables.Count = 0 Then
+                        Dim t = ds.Tables.Add("GodisnjiObrasci")
+                        For Each k In {"DATUMREGISTRACIJE", "VECINSKIVLASNIK", "POSTOKAPITALA", "DJELATNOST", "KANTONALNIURED", "PERIODOD", "PERIODDO", "POSLJED", "BANKA2", "BANKARACUN2",
+                                       "BANKA3", "BANKARACUN3", "RACUNOVODJA", "RACUNOVODJAADRESA", "RACUNOVODJADOZVOLA", "RACUNOVODJATELEFON", "RACUNOVODJAJMBG", "PUTDOEXCELA"}
+                            t.Columns.Add("POM_" & k, If(k = "POSTOKAPITALA", GetType(Decimal), If(k.StartsWith("PERIOD"), GetType(Date), GetType(String))))
+                        Next
+                        t.Rows.Add(t.NewRow())
+                    End If
+                    Return New Dictionary(Of String, Object) From {{"", ds.Copy()}}
+                End SyncLock
+
+            ' The crafts' check of the posted lines (ObrtiPregled): the kept ledger lines, and a line's description changed
+            ' (the leading digit the books take the line's kind from).
+            Case "Obrt_PopulateGrid"
+                Dim odgovor As New DataSet("Obrt")
+                SyncLock _lock
+                    Dim gk = Kept(firma, "GKStavke", False)
+                    odgovor.Tables.Add(If(gk Is Nothing OrElse gk.Tables.Count = 0, New DataTable("GKStavke"), gk.Tables(0).Copy()))
+                End SyncLock
+                Return New Dictionary(Of String, Object) From {{"", odgovor}}
+            Case "Obrt_Update"
+                SyncLock _lock
+                    Dim gk = Kept(firma, "GKStavke", True)
+                    Dim red = If(gk.Tables.Count = 0, Nothing, gk.Tables(0).Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) CInt(x("GKM_ID")) = CInt(ulaz("ID"))))
+                    If red Is Nothing Then Return New Dictionary(Of String, Object) From {{"", "Stavka " & CInt(ulaz("ID")) & " ne postoji."}}
+                    red("GKM_OPIS") = tekst("Opis")
+                    Return New Dictionary(Of String, Object) From {{"", ""}}
+                End SyncLock
         End Select
         Return Nothing
     End Function

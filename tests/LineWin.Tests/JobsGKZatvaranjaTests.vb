@@ -166,4 +166,91 @@ Public Class JobsGKZatvaranjaTests
         Assert.Equal({"2110:0/0:0/120:-120", "4320:0/0:120/0:120"}, Nalog("'50'"))
     End Sub
 
+    <Fact>
+    Public Sub GodisnjiObrasciKeepTheFirmsDataForTheNextOpeningAndAskForATemplateToExport()
+        ' The cities' cache, as the main window's start loads it (the firm's municipality code reads it).
+        classDrzaveKantoniOpcine.QueueGradovi(1)
+        Using f As New MainForm
+            Dim obrasci = JobsGKUpitTests.Prikazi(Of GKGodisnjiObrasciForm)(f, f.btnGKGodisnjiObrasci)
+            ' Nothing saved yet: the screen opens with empty fields; Export without a loaded template warns.
+            Assert.Equal("", obrasci.txtRacunovodja.Text)
+            Assert.Single(JobsGKUpitTests.PorukeOd(Sub() Klik(obrasci.btnExport)))
+            obrasci.txtRacunovodja.Text = "Ana Racunovodja" : obrasci.txtBanka2.Text = "Banka Dva" : obrasci.txtRacun2.Text = "1234567890123456"
+            obrasci.dePeriodOd.EditValue = New Date(CInt(G), 1, 1) : obrasci.dePeriodDo.EditValue = New Date(CInt(G), 12, 31)
+            Assert.Empty(JobsGKUpitTests.PorukeOd(Sub() Klik(obrasci.btnSnimi)))
+            obrasci.Close()
+            obrasci.Dispose()
+            obrasci = JobsGKUpitTests.Prikazi(Of GKGodisnjiObrasciForm)(f, f.btnGKGodisnjiObrasci)
+            Assert.Equal({"Ana Racunovodja", "Banka Dva", "1234567890123456"}, {obrasci.txtRacunovodja.Text, obrasci.txtBanka2.Text, obrasci.txtRacun2.Text})
+            Assert.Equal(New Date(CInt(G), 12, 31), CDate(obrasci.dePeriodDo.EditValue))
+            obrasci.Close()
+            obrasci.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ObrtiCheckListsThePostedLinesAndMarksALinesKindOnEnter()
+        JobsGKUpitTests.NaloziSPartnerima()
+        Using f As New MainForm
+            Dim o = JobsGKUpitTests.Prikazi(Of ObrtiForm)(f, f.btnGKObrti)
+            Try
+                Klik(o.btnKontrola)
+                Dim p = Application.OpenForms.OfType(Of ObrtiPregled)().Single()
+                Try
+                    Dim redovi = CType(p.GCC.DataSource, DataTable)
+                    Assert.Equal(8, redovi.Rows.Count)
+                    ' Enter on a line puts the kind 1 before its description, a second Enter kind 2; the server keeps it.
+                    p.GView.FocusedRowHandle = 0
+                    Dim opis = CStr(p.GView.GetFocusedRowCellValue(p.colGKM_OPIS))
+                    Dim id = CInt(p.GView.GetFocusedRowCellValue(p.colGKM_ID))
+                    Dim tabela = p.GCC.Controls.OfType(Of DataGridView)().Single()
+                    For Each ocekivano In {"1" & opis, "2" & opis}
+                        GetType(DataGridView).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(tabela, {New KeyEventArgs(Keys.Enter)})
+                        Assert.Equal(ocekivano, CStr(p.GView.GetFocusedRowCellValue(p.colGKM_OPIS)))
+                    Next
+                Finally
+                    p.Close()
+                    p.Dispose()
+                End Try
+                ' The next check reads the kept description.
+                Klik(o.btnKontrola)
+                Dim p2 = Application.OpenForms.OfType(Of ObrtiPregled)().Single()
+                Assert.Equal(1, CType(p2.GCC.DataSource, DataTable).Rows.Cast(Of DataRow)().Count(Function(r) CStr(r("GKM_OPIS")).StartsWith("2Nalog")))
+                p2.Close()
+                p2.Dispose()
+            Finally
+                o.Close()
+                o.Dispose()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExcelInjectWritesTheThreeDigitAccountsBalancesIntoTheWorkbook()
+        JobsGKUpitTests.Konta({"211", "Kupci", "152"}, {"611", "Prihodi", ""})
+        JobsGKUpitTests.Knjizi({"10", "1", G, "2", "1", "211", "P1", "Kupac Jedan", "80", "0"}, {"10", "1", G, "2", "1", "611", "", "", "0", "80"})
+        Dim put = IO.Path.Combine(IO.Path.GetTempPath(), "inject_" & Guid.NewGuid().ToString("N") & ".xlsx")
+        Using f As New MainForm
+            Dim e = JobsGKUpitTests.Prikazi(Of GKExcelInject)(f, f.GKExcelInjector)
+            Try
+                ' No workbook chosen: a warning.
+                Assert.Contains("Niste odabrali Excel Datoteku", String.Join("|", JobsGKUpitTests.PorukeOd(Sub() Klik(e.btnSnimi))))
+                ' The workbook as Browse loads it.
+                e.ExcelKontrola.SaveDocument(put)
+                e.ExcelKontrola.LoadDocument(put)
+                e.lbnBrowse.Text = e.ExcelKontrola.Document.Options.Save.CurrentFileName
+                Dim knjiga = e.ExcelKontrola.Document
+                Assert.Empty(JobsGKUpitTests.PorukeOd(Sub() Klik(e.btnSnimi)))
+                ' Sheet "gk": a row for each account 001-999 (KONTO in C), 211 debit 80 and 611 credit 80 in the period (G, H).
+                Dim list = knjiga.Worksheets("gk")
+                Assert.Equal({"211", "80", "0"}, {list.Cells("C211").Value.ToString(), list.Cells("G211").Value.ToString(), list.Cells("H211").Value.ToString()})
+                Assert.Equal({"611", "0", "80"}, {list.Cells("C611").Value.ToString(), list.Cells("G611").Value.ToString(), list.Cells("H611").Value.ToString()})
+                Assert.Equal("999", list.Cells("C999").Value.ToString())
+            Finally
+                e.Dispose()
+                IO.File.Delete(put)
+            End Try
+        End Using
+    End Sub
+
 End Class
