@@ -61,6 +61,11 @@ Public Class JobsGKZatvaranjaTests
                 d.deDatum.EditValue = New Date(CInt(G), 3, 15)
                 Klik(d.btnOsvjezi)
                 Assert.Equal({"P1:Kupac Jedan:DOK-5:50:0:50", "P1:Kupac Jedan:DOK-3:300:0:300"}, Redovi(d.GControl.DataSource, kolone))
+                ' Print shows the grid's preview.
+                Dim prije = Application.OpenForms.Count
+                Klik(d.btnPrint)
+                Assert.Equal(prije + 1, Application.OpenForms.Count)
+                Application.OpenForms.Cast(Of Form)().Last().Close()
                 d.txtKupac.Text = "P9"
                 Klik(d.btnOsvjezi)
                 Assert.Empty(Redovi(d.GControl.DataSource, kolone))
