@@ -2,7 +2,7 @@
 ' GKStavke, account types from the saved account plan: 152 customers, 153 suppliers): the due receivables by document
 ' (DospPotDok ...), the compensations (Kompenzacije_*, kept as family Kompenzacije) and the compensation order
 ' (GK_KompenzacijskiNalog), the cessions (Cesije_*, kept as family Cesije) and their posting; the yearly forms' data
-' (GK_GodisnjiObrasci_Load/_Snimi) and the crafts' check of the posted lines (Obrt_PopulateGrid, Obrt_Update).
+' (GK_GodisnjiObrasci_Load/_Snimi), the closing screens' partner lists (GK_Rucno_Partneri) and the crafts' check of the posted lines (Obrt_PopulateGrid, Obrt_Update).
 Partial Public Class Store
 
     ''' <summary>A partner's document on one account: the invoice's amount and what the other side closed of it.</summary>
@@ -298,6 +298,33 @@ Partial Public Class Store
                     Next
                 End SyncLock
                 Return New Dictionary(Of String, Object) From {{"", ""}}
+
+            ' The partners of the closing screens' lists (GK_Rucno_Partneri, sTip 1 customers, 2 suppliers): the kept
+            ' partners with lines on accounts of the kind, with their city's name (G_GRADIME).
+            Case "GK_Rucno_Partneri"
+                Dim tip = If(tekst("sTip") = "2", "153", "152")
+                Dim tipovi As New Dictionary(Of String, String)
+                Dim sifre = Knjizenja(firma, tipovi).Where(Function(r) If(tipovi.ContainsKey(Convert.ToString(r("GKM_KONTO"))), tipovi(Convert.ToString(r("GKM_KONTO"))), Convert.ToString(r("K_TIPKONTA"))) = tip).
+                            Select(Function(r) Convert.ToString(r("GKM_PARTNER"))).Where(Function(x) x <> "").Distinct().ToList()
+                Dim odgovor As New DataSet("Partneri")
+                SyncLock _lock
+                    Dim partneri = Kept(firma, "Partneri", False), gradovi = Kept(firma, "Gradovi", False)
+                    Dim t = If(partneri Is Nothing OrElse partneri.Tables.Count = 0, New DataTable("Partneri"), partneri.Tables(0).Clone())
+                    If Not t.Columns.Contains("P_SIFRA") Then t.Columns.Add("P_SIFRA") : t.Columns.Add("P_NAZIV")
+                    If Not t.Columns.Contains("G_GRADIME") Then t.Columns.Add("G_GRADIME")
+                    For Each sifra In sifre.OrderBy(Function(x) x)
+                        Dim p = If(partneri Is Nothing OrElse partneri.Tables.Count = 0, Nothing, partneri.Tables(0).Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("P_SIFRA")) = sifra))
+                        Dim n = t.NewRow()
+                        If p IsNot Nothing Then n.ItemArray = p.ItemArray.Concat(Enumerable.Repeat(Of Object)(DBNull.Value, t.Columns.Count - p.ItemArray.Length)).ToArray()
+                        n("P_SIFRA") = sifra
+                        Dim grad = If(p Is Nothing OrElse Not p.Table.Columns.Contains("P_GRADID") OrElse gradovi Is Nothing OrElse gradovi.Tables.Count = 0, Nothing,
+                                      gradovi.Tables(0).Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("GRAD_ID")) = Convert.ToString(p("P_GRADID"))))
+                        n("G_GRADIME") = If(grad Is Nothing OrElse Not grad.Table.Columns.Contains("G_GRADIME"), "", Convert.ToString(grad("G_GRADIME")))
+                        t.Rows.Add(n)
+                    Next
+                    odgovor.Tables.Add(t)
+                End SyncLock
+                Return New Dictionary(Of String, Object) From {{"", odgovor}}
 
             ' The yearly forms' data (GKGodisnjiObrasciForm): one row a firm, each save replaces it; before the first save
             ' a blank row of the columns the screen reads and writes.

@@ -81,6 +81,28 @@ Public Class JobsGKZatvaranjaTests
     End Sub
 
     <Fact>
+    Public Sub DospjelaPotrazivanjaAndObavezeListThePartnersOfTheirKindAndJoinTheChosen()
+        JobsGKUpitTests.NaloziSPartnerima()
+        Using f As New MainForm
+            For Each par In {Tuple.Create(CObj(f.gkKupciDospjelaPotrazivanja), "Dospjela potrazivanja", {"P1:Kupac Jedan", "P2:Kupac Dva"}),
+                             Tuple.Create(CObj(f.gkDobavljaciDospjeleObaveze), "Dospjele obaveze", {"P1:Kupac Jedan"})}
+                Dim z = JobsGKUpitTests.Prikazi(Of GKZatvaranjeIzvForm)(f, par.Item1)
+                Try
+                    Assert.Equal(par.Item2, z.Text)
+                    Assert.Equal(par.Item3, Redovi(z.GCPartneri.DataSource, "P_SIFRA", "P_NAZIV"))
+                    ' None chosen: the report goes for all partners of the list; else for those chosen.
+                    Assert.Equal(String.Join(",", par.Item3.Select(Function(x) "'" & x.Split(":"c)(0) & "'")), z.NizPartnera())
+                    z.GVPartneri.SelectRow(par.Item3.Length - 1)
+                    Assert.Equal("'" & par.Item3.Last().Split(":"c)(0) & "'", z.NizPartnera())
+                Finally
+                    z.Close()
+                    z.Dispose()
+                End Try
+            Next
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub KompenzacijeSavesThePartnersChosenItemsAndOffersOnlyTheOthersForTheNext()
         JobsGKUpitTests.NaloziSPartnerima()
         Using f As New MainForm
