@@ -20,6 +20,7 @@ Public Class HotelZurnalForm
 
         Resursi()
         PopulateComboOpcije()
+        PopulateCM_Grupe()
 
         LoadUserSettings()
 
@@ -776,7 +777,7 @@ Public Class HotelZurnalForm
             Case 3
                 pAgencijaID = GView.GetFocusedRowCellValue(col_POSS_AGENCIJAID)
             Case 4
-                pGostID = GView.GetFocusedRowCellValue(col_POSS_OSOBAID)
+                pSobaID = GView.GetFocusedRowCellValue(col_POSS_SOB_ID)
         End Select
 
         Dim pStr As String = ""

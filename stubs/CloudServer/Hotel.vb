@@ -13,13 +13,17 @@
 ' packages (Complexi_*: a service's parts, family "Complexi").
 ' Also the journal's posting to the ledger and its take-back (Zurnal_Knjizi, PovratNaloga_PopulateLV / _Execute: the
 ' journal lines marked with the order) and the guests by nationality (Izvjestaj_PoNacionalnosti, from the stays).
+' The front desk's room change (FrontDesk_PromjenaSobe: the stay to another room of the property, which the rooms' list,
+' Sobe_PopulateGrid, also names as SOB_*) and check-outs (FrontDesk_Checkout*: the checked-in stays of a stay, room, company or
+' group get status 3 and leave today), the journal's marks (Zurnal_PromjeniGrupu: the line's stay's group, whose name the
+' lines give as POG_NAZIV; Zurnal_PromjeniStatus(Više)Faktura: the lines' invoice) and a balance (Folio_SaldoKonta).
 Imports System.Reflection
 
 Partial Public Class Store
 
     ''' <summary>The answer of one of the hotel's computed operations, or Nothing for any other operation.</summary>
     Private Function HotelObracun(firma As String, op As Operacija, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
-        If Not {"FrontDesk_PopulateSC", "FrontDesk_PopulateTipKat", "Zurnal_Snimi", "Zurnal_Load", "Zurnal_PopulateGrid", "Posjete_getSaldo", "Folio_PopulateGCGosti", "Folio_PopulateFolio", "Blagajna_PopulateRepositoryNacinPlacanja", "Fakture_PopulateGridSource", "Fakture_GetSaldo", "Fakture_NovaFaktura", "Cleaning_Maintenance_Poruke_Nepotvrdjeno_PopulateGrid", "Cleaning_Maintenance_Poruke_Nepotvdjeno_BrzaPromjenaStatusa", "Cleaning_Maintenance_Poruke_Nepotvdjeno_PromjeniSve", "Historija_PopulateGCGosti", "Historija_PopulateCGHistory", "Rates_PopulateGridTipKat", "Rates_PopulateCBOUsluge", "Rates_PopulateGrid", "Rates_Snimi", "Rates_LoadFields", "Rates_Brisi", "Statistika", "Resources_PopulatePG_Po_Sobama", "Complexi_PopulateGridArtikal", "Complexi_PopulateGridArtikal2", "Complexi_Snimi", "Complexi_LoadFields", "Complexi_Brisi", "Zurnal_Knjizi", "PovratNaloga_PopulateLV", "PovratNaloga_Execute", "Izvjestaj_PoNacionalnosti"}.Contains(op.Name) Then Return Nothing
+        If Not {"FrontDesk_PopulateSC", "FrontDesk_PopulateTipKat", "Zurnal_Snimi", "Zurnal_Load", "Zurnal_PopulateGrid", "Posjete_getSaldo", "Folio_PopulateGCGosti", "Folio_PopulateFolio", "Blagajna_PopulateRepositoryNacinPlacanja", "Fakture_PopulateGridSource", "Fakture_GetSaldo", "Fakture_NovaFaktura", "Cleaning_Maintenance_Poruke_Nepotvrdjeno_PopulateGrid", "Cleaning_Maintenance_Poruke_Nepotvdjeno_BrzaPromjenaStatusa", "Cleaning_Maintenance_Poruke_Nepotvdjeno_PromjeniSve", "Historija_PopulateGCGosti", "Historija_PopulateCGHistory", "Rates_PopulateGridTipKat", "Rates_PopulateCBOUsluge", "Rates_PopulateGrid", "Rates_Snimi", "Rates_LoadFields", "Rates_Brisi", "Statistika", "Resources_PopulatePG_Po_Sobama", "Complexi_PopulateGridArtikal", "Complexi_PopulateGridArtikal2", "Complexi_Snimi", "Complexi_LoadFields", "Complexi_Brisi", "Zurnal_Knjizi", "PovratNaloga_PopulateLV", "PovratNaloga_Execute", "Izvjestaj_PoNacionalnosti", "Sobe_PopulateGrid", "FrontDesk_PromjenaSobe", "FrontDesk_CheckoutGost", "FrontDesk_CheckoutSoba", "FrontDesk_CheckoutFirma", "FrontDesk_CheckoutGrupa", "Zurnal_PromjeniGrupu", "Zurnal_PromjeniStatusFaktura", "Zurnal_PromjeniStatusVišeFaktura", "Folio_SaldoKonta"}.Contains(op.Name) Then Return Nothing
         Dim redovi = Function(porodica As String) As List(Of DataRow)
                          Dim ds = Kept(firma, porodica, False)
                          Return If(ds Is Nothing OrElse ds.Tables.Count = 0, New List(Of DataRow), ds.Tables(0).Rows.Cast(Of DataRow)().ToList())
@@ -302,6 +306,7 @@ Partial Public Class Store
                                 red(k) = p(k)
                             Next
                             red("Subject") = p("POSS_OSOBAIME")
+                            red("POG_NAZIV") = redovi("Events").Where(Function(x) s(x("POG_ID")) = s(p("POSS_GRUPAID"))).Select(Function(x) s(x("POG_NAZIV"))).FirstOrDefault()
                             red("Soba") = sobe.Where(Function(x) s(x("ID")) = s(p("POSS_SOB_ID"))).Select(Function(x) s(x("Broj"))).FirstOrDefault()
                         End If
                         Dim a = artikli.FirstOrDefault(Function(x) s(x("ART_SIFRA")) = s(z("Z_SIFRA")))
@@ -376,6 +381,74 @@ Partial Public Class Store
                         t.Rows.Add("", ime, "", "", g.Count(Function(p) dan(p, "POSS_ODBOR", "POSS_ODREZ").Date >= od),
                                    g.Sum(Function(p) Math.Max(0, (New Date(Math.Min(doDana.Ticks, dan(p, "POSS_DOBOR", "POSS_DOREZ").Date.Ticks)) - New Date(Math.Max(od.Ticks, dan(p, "POSS_ODBOR", "POSS_ODREZ").Date.Ticks))).Days)))
                     Next
+                Case "Sobe_PopulateGrid"
+                    ' The property's rooms as kept, also under the names the room change reads: id, number, type and category with their names.
+                    Dim sveSobe = Kept(firma, "Sobe", False)
+                    Dim t = If(sveSobe Is Nothing OrElse sveSobe.Tables.Count = 0, New DataTable("Sobe"), sveSobe.Tables(0).Clone())
+                    For Each k In {"SOB_ID", "SOB_BROJ", "SOB_TIPID", "SOB_KATEGORIJAID", "SOT_NAZIV", "SOK_NAZIV"}
+                        t.Columns.Add(k)
+                    Next
+                    Dim ime = Function(porodica As String, id As Object) redovi(porodica).Where(Function(x) s(x(0)) = s(id)).Select(Function(x) s(x(1))).FirstOrDefault()
+                    For Each r In sobe.Where(Function(x) s(x("ObjekatID")) = s(vrijednost("ObjekatID")))
+                        Dim n = t.NewRow()
+                        For Each c As DataColumn In r.Table.Columns
+                            If t.Columns.Contains(c.ColumnName) Then n(c.ColumnName) = r(c)
+                        Next
+                        n("SOB_ID") = r("ID") : n("SOB_BROJ") = r("Broj") : n("SOB_TIPID") = r("Tip") : n("SOB_KATEGORIJAID") = r("Kat")
+                        n("SOT_NAZIV") = ime("TipoviSoba", r("Tip")) : n("SOK_NAZIV") = ime("KategorijeSoba", r("Kat"))
+                        t.Rows.Add(n)
+                    Next
+                    odgovor.Tables.Add(t)
+                Case "FrontDesk_PromjenaSobe"
+                    ' The stay (PosiljalacID) moved to the property's room CurrValue, of that room's type and category; no such room: the message.
+                    Dim soba = sobe.FirstOrDefault(Function(x) s(x("ID")) = s(vrijednost("CurrValue")))
+                    Dim p = posjeta(vrijednost("PosiljalacID"))
+                    If soba Is Nothing OrElse p Is Nothing Then
+                        izlaz("sMessage") = "Soba " & s(vrijednost("CurrValue")) & " ne postoji."
+                        izlaz("") = 0
+                        Return izlaz
+                    End If
+                    p("POSS_SOB_ID") = soba("ID") : p("POSS_SOB_TIP") = soba("Tip") : p("POSS_SOB_KAT") = soba("Kat")
+                    izlaz("") = CInt(p("POSS_ID"))
+                    Return izlaz
+                Case "FrontDesk_CheckoutGost", "FrontDesk_CheckoutSoba", "FrontDesk_CheckoutFirma", "FrontDesk_CheckoutGrupa"
+                    ' The checked-in stays (status 2) of the guest's stay, the room, the company or the group checked out (status 3): they leave today at the hotel's end time (a stay that came today after it: when it came).
+                    Dim polje = New Dictionary(Of String, String()) From {{"FrontDesk_CheckoutGost", {"POSS_ID", "PossID"}}, {"FrontDesk_CheckoutSoba", {"POSS_SOB_ID", "TekucaSobaID"}},
+                                                                           {"FrontDesk_CheckoutFirma", {"POSS_FIRMAID", "TekucaFirmaID"}}, {"FrontDesk_CheckoutGrupa", {"POSS_GRUPAID", "TekucaGrupaID"}}}(op.Name)
+                    Dim odlazak As Date
+                    If Not Date.TryParse(Today.ToString("yyyy-MM-dd") & " " & s(vrijednost("TimeEnd")), odlazak) Then odlazak = Today
+                    For Each p In redovi("Posjete").Where(Function(x) CInt(broj(x("POSS_STATUSSTAVKE"))) = 2 AndAlso s(x(polje(0))) = s(vrijednost(polje(1))))
+                        p("POSS_STATUSSTAVKE") = 3 : p("POSS_CHECKOUT") = True : p("POSS_DOBOR") = If(odlazak < dan(p, "POSS_ODBOR", "POSS_ODREZ"), dan(p, "POSS_ODBOR", "POSS_ODREZ"), odlazak)
+                    Next
+                    izlaz("") = ""
+                    Return izlaz
+                Case "Zurnal_PromjeniGrupu"
+                    ' The group (event) of the stay of the journal line.
+                    Dim z = zurnal.FirstOrDefault(Function(x) s(x("Z_ID")) = s(vrijednost("ZID")))
+                    Dim p = If(z Is Nothing, Nothing, posjeta(z("Z_POSS_ID")))
+                    If p IsNot Nothing Then p("POSS_GRUPAID") = vrijednost("GrupaID")
+                    izlaz("") = ""
+                    Return izlaz
+                Case "Zurnal_PromjeniStatusFaktura", "Zurnal_PromjeniStatusVišeFaktura"
+                    ' The invoice the journal line (or each line of the list ZIDs) is marked with.
+                    Dim jt = Kept(firma, "Zurnal", True).Tables(0)
+                    If Not jt.Columns.Contains("Z_FAKTURA_ID") Then jt.Columns.Add("Z_FAKTURA_ID", GetType(Integer))
+                    Dim ids = If(op.Name = "Zurnal_PromjeniStatusFaktura", {s(vrijednost("ZID"))}, s(vrijednost("ZIDs")).Split(","c))
+                    For Each z As DataRow In jt.Rows
+                        If ids.Contains(s(z("Z_ID"))) Then z("Z_FAKTURA_ID") = vrijednost("FakturaID")
+                    Next
+                    izlaz("") = ""
+                    Return izlaz
+                Case "Folio_SaldoKonta"
+                    ' The balance of the property's journal lines of the guest (0), group (1), company (2), agency (3) or room (4) of their stays.
+                    Dim kljuc = {({"POSS_OSOBAID", "GostID"}), ({"POSS_GRUPAID", "GrupaID"}), ({"POSS_FIRMAID", "Firma_ID"}), ({"POSS_AGENCIJAID", "AgencijaID"}), ({"POSS_SOB_ID", "SobaID"})}(CInt(vrijednost("Vrsta")))
+                    Dim linije = zurnal.Where(Function(z)
+                                                  Dim p = posjeta(z("Z_POSS_ID"))
+                                                  Return p IsNot Nothing AndAlso s(z("Z_ObjekatID")) = s(vrijednost("ObjekatID")) AndAlso s(p(kljuc(0))) = s(vrijednost(kljuc(1)))
+                                              End Function).ToList()
+                    Dim duguje = linije.Sum(Function(z) broj(z("Z_DUGUJE"))), potrazuje = linije.Sum(Function(z) broj(z("Z_POTRAZUJE")))
+                    izlaz("") = String.Format(Globalization.CultureInfo.InvariantCulture, "Duguje: {0:0.00}  Potrazuje: {1:0.00}  Saldo: {2:0.00}", duguje, potrazuje, duguje - potrazuje)
+                    Return izlaz
                 Case "Posjete_getSaldo"
                     ' What the partner owes: its stays' journal debit less their credit.
                     izlaz("") = linijePartnera(s(vrijednost("PartnerID"))).Sum(Function(z) broj(z("Z_DUGUJE")) - broj(z("Z_POTRAZUJE")))

@@ -10,7 +10,8 @@
 ' and kind names and its latest plate, engine, owner and driver; a load gives its parts; the model, body and kind
 ' look-ups read what SVMarkeVozila, SVKaroserija and SVVrsteVozila keep. The work orders' headers (SVNaloziZag) are kept
 ' as sent (family Nalozi_Zag); their list (of a kind, VS) names customer, vehicle and servicer; a vehicle is found by id or
-' plate with its latest owner, driver and last order; a new number counts the kind's orders of the year.
+' plate with its latest owner, driver and last order; a new number counts the kind's orders of the year. An order's lines
+' from a service norm (Nalozi_IzNormativa_*): a line per part of the norm (family Normativi) in the lines' family Nalozi_Sta.
 Partial Public Class Store
 
     ''' <summary>The answer of an operation this file computes (see above), or Nothing for any other operation.</summary>
@@ -326,6 +327,39 @@ Partial Public Class Store
                         Next
                     End If
                     pogled.Tables.Add(k)
+                Case "Nalozi_IzNormativa_PopulateGRID", "Nalozi_IzNormativa_Kreiraj"
+                    ' An order's lines from a service norm (SVNaloziIzNormi): the list gives each norm's name once (ID its place);
+                    ' the making adds to the order a line per part of the norm named (article, quantity, the new line's kind of
+                    ' service 1), the order's lines removed first when asked (SaBrisanjem).
+                    Dim norme = Kept(firma, "Normativi", False)
+                    Dim dijelovi = If(norme Is Nothing OrElse norme.Tables.Count = 0, New List(Of DataRow), norme.Tables(0).Rows.Cast(Of DataRow)().ToList())
+                    If op.Name = "Nalozi_IzNormativa_PopulateGRID" Then
+                        Dim t = pogled.Tables.Add("Norme")
+                        t.Columns.Add("ID", GetType(Integer)) : t.Columns.Add("TEM_NAZIV")
+                        For Each ime In dijelovi.Select(Function(r) Convert.ToString(r("TEM_NAZIV"))).Distinct()
+                            t.Rows.Add(t.Rows.Count + 1, ime)
+                        Next
+                    Else
+                        Dim stavke = Kept(firma, "Nalozi_Sta", True)
+                        If stavke.Tables.Count = 0 Then
+                            Dim nova = stavke.Tables.Add("DT")
+                            nova.Columns.Add("SES_ID", GetType(Integer)) : nova.Columns.Add("SEZ_ID", GetType(Integer)) : nova.Columns.Add("SES_SIFRA") : nova.Columns.Add("SES_KOL", GetType(Decimal)) : nova.Columns.Add("SES_SERBR") : nova.Columns.Add("SES_SERBR2")
+                            nova.Columns.Add("SES_VRSTASERVISAID", GetType(Integer)) : nova.Columns.Add("SES_IZDATNICA", GetType(Integer)) : nova.Columns.Add("SES_DATUMJAMSTVA", GetType(Date))
+                        End If
+                        Dim st = stavke.Tables(0)
+                        If True.Equals(ulaz("SaBrisanjem")) Then
+                            For Each r In st.Select("SEZ_ID = " & CInt(ulaz("ZagID")))
+                                st.Rows.Remove(r)
+                            Next
+                        End If
+                        For Each d In dijelovi.Where(Function(r) Convert.ToString(r("TEM_NAZIV")) = Convert.ToString(ulaz("TemNaziv")))
+                            Dim n = st.NewRow()
+                            n("SES_ID") = st.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("SES_ID"))).DefaultIfEmpty(0).Max() + 1
+                            n("SEZ_ID") = ulaz("ZagID") : n("SES_SIFRA") = d("TEM_SIFRA") : n("SES_KOL") = d("TEM_KOL") : n("SES_VRSTASERVISAID") = 1 : n("SES_IZDATNICA") = 0
+                            st.Rows.Add(n)
+                        Next
+                        Return New Dictionary(Of String, Object) From {{"", ""}}
+                    End If
                 Case "Normativi_Snimi", "Normativi_Brisi", "Normativi_PopulateGrid", "Normativi_LoadStavke"
                     ' The service norms (SVNormativiForm): a norm is its name (TEM_NAZIV) and its lines (article, quantity); a save
                     ' replaces the name's lines (family Normativi), the list gives each name once, the lines those of a name.

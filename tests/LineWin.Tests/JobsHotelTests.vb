@@ -89,7 +89,7 @@ Public Class JobsHotelTests
     ''' Opens an MDI screen from a ribbon command whose caption its group shares (SV "postavke", BUILD "normativi"): the page's menu holds
     ''' the group as a submenu of that text, and the command is the item of that text with no submenu of its own.
     ''' </summary>
-    Private Shared Function OtvoriStavku(Of T As Form)(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As T
+    Friend Shared Function OtvoriStavku(Of T As Form)(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As T
         Dim h = f.Handle
         Dim svi = Function(items As ToolStripItemCollection) items.OfType(Of ToolStripMenuItem)()
         Dim stranica = svi(CType(f.RibonAplikacije, MenuStrip).Items).Single(Function(x) x.Text = strana.Text)
@@ -149,7 +149,7 @@ Public Class JobsHotelTests
     End Sub
 
     ''' <summary>Raises a control's Validating as leaving it does (the screens look a typed code up there).</summary>
-    Private Shared Sub Napusti(ByVal c As Control)
+    Friend Shared Sub Napusti(ByVal c As Control)
         GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {New System.ComponentModel.CancelEventArgs()})
     End Sub
 

@@ -35,7 +35,7 @@ Public Class JobsServisTests
                                                              End Function)
 
     ''' <summary>The server's data the program has no save of here: warehouses and rights, partners, articles and prices, a cost centre, the firm.</summary>
-    Private Shared Function Podaci() As String
+    Friend Shared Function Podaci() As String
         Dim folder = Path.Combine(Path.GetTempPath(), "JobsServis_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         Dim pisi = Sub(porodica As String, tabela As String, kolone As String(), redovi As Object()())
@@ -87,7 +87,7 @@ Public Class JobsServisTests
     End Sub
 
     ''' <summary>The main window as the program starts it for the signed-in user, the code lists refreshed, then the licence flags of the pages.</summary>
-    Private Shared Function Glavna() As MainForm
+    Friend Shared Function Glavna() As MainForm
         gAutoLoginKorisnik = "admin"
         gAutoLoginPassword = "admin123"
         Dim f As New MainForm
@@ -108,7 +108,7 @@ Public Class JobsServisTests
     End Function
 
     ''' <summary>The screen a ribbon command of the shown main window opens (its Load comes with it).</summary>
-    Private Shared Function Pokreni(Of T As Form)(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As T
+    Friend Shared Function Pokreni(Of T As Form)(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As T
         Dim h = f.Handle
         ' The command is the page's item of its caption with no submenu (a group of the same caption holds it: VP "Servisi").
         Dim svi = Function(items As ToolStripItemCollection) items.OfType(Of ToolStripMenuItem)()
@@ -394,7 +394,7 @@ Public Class JobsServisTests
     ''' Drives the modal dialog of type T that the call opens (radnja gets it, on a timer's tick); another modal window (a
     ''' message, a picker) is closed by a second timer and counted. A failure inside radnja closes the dialog and is raised after.
     ''' </summary>
-    Private Shared Function UDijalogu(Of T As Form)(ByVal poziv As Action, ByVal radnja As Action(Of T)) As Integer
+    Friend Shared Function UDijalogu(Of T As Form)(ByVal poziv As Action, ByVal radnja As Action(Of T)) As Integer
         Dim poruke = 0
         Dim uradjeno = False
         Dim greska As Exception = Nothing
