@@ -27,7 +27,8 @@ Partial Public Class Store
         If op.Contract = "ICloudServisiVozila" AndAlso (op.Name.StartsWith("Vozila_") OrElse op.Name.StartsWith("Nalozi_") OrElse op.Name.StartsWith("Normativi_")) Then Return Vozila(op, firma, ulaz)
         If op.Contract = "ICloudReal" AndAlso op.Name = "Statistika_PopulateGrid" Then
             ' The real-estate statistics (RealReportForm): a row for each kept lease contract with its property, number, tenant,
-            ' status (its id) and kind of business by name; the invoiced columns stay empty (no invoices are made from contracts here).
+            ' status (its id) and kind of business by name, one for each of its premises (name, floor, mark and area of the premises,
+            ' the finish's name, the billed area); the invoiced columns stay empty (no invoices are made from contracts here).
             SyncLock _lock
                 Dim naziv = Function(porodica As String, kljuc As String, id As Object, polje As String) As String
                                 Dim k = Kept(firma, porodica, False)
@@ -44,20 +45,90 @@ Partial Public Class Store
                     t.Columns.Add(c, GetType(Decimal))
                 Next
                 Dim ugovori = Kept(firma, "Ugovori", False)
+                Dim prostori = Kept(firma, "Ugovori_Poslovni", False)
+                Dim pp = Kept(firma, "PP", False)
                 If ugovori IsNot Nothing AndAlso ugovori.Tables.Count > 0 Then
                     For Each u As DataRow In ugovori.Tables(0).Rows
-                        Dim r = t.NewRow()
-                        r("OBJEKAT") = naziv("RealObjekti", "OB_ID", u("UG_OBJEKATID"), "OB_NAZIV")
-                        r("UGOVOR") = u("UG_BROJUGOVORA")
-                        r("ZAKUPAC") = naziv("Partneri", "P_SIFRA", u("UG_ZAKUPACID"), "P_NAZIV")
-                        r("STATUS") = u("UG_STATUSUGOVORAID")
-                        r("VRSTADJELATNOSTI") = naziv("VrstaDjelatnosti", "VD_ID", u("UG_VRSTADJELATNOSTIID"), "VD_NAZIV")
-                        t.Rows.Add(r)
+                        ' A row for each of the contract's premises (Ugovori_Snimi_Poslovni: the premises, its finish and billed area), else one.
+                        Dim svoji = If(prostori Is Nothing OrElse prostori.Tables.Count = 0 OrElse Not prostori.Tables(0).Columns.Contains("UPP_UG_ID"), New List(Of DataRow),
+                                       prostori.Tables(0).Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("UPP_UG_ID")) = Convert.ToString(u("UG_ID"))).ToList())
+                        For Each p In If(svoji.Count = 0, New List(Of DataRow) From {Nothing}, svoji)
+                            Dim r = t.NewRow()
+                            r("OBJEKAT") = naziv("RealObjekti", "OB_ID", u("UG_OBJEKATID"), "OB_NAZIV")
+                            r("UGOVOR") = u("UG_BROJUGOVORA")
+                            r("ZAKUPAC") = naziv("Partneri", "P_SIFRA", u("UG_ZAKUPACID"), "P_NAZIV")
+                            r("STATUS") = u("UG_STATUSUGOVORAID")
+                            r("VRSTADJELATNOSTI") = naziv("VrstaDjelatnosti", "VD_ID", u("UG_VRSTADJELATNOSTIID"), "VD_NAZIV")
+                            If p IsNot Nothing Then
+                                Dim prostor = If(pp Is Nothing OrElse pp.Tables.Count = 0 OrElse Not pp.Tables(0).Columns.Contains("PP_ID"), Nothing, pp.Tables(0).Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("PP_ID")) = Convert.ToString(p("UPP_PP_ID"))))
+                                If prostor IsNot Nothing Then r("PROSTOR") = prostor("PP_NAZIV") : r("ETAZA") = prostor("PP_ETAZA") : r("OZNAKA") = prostor("PP_OZNAKA") : r("POVRSINA") = prostor("PP_POVRSINA")
+                                r("VRSTAIZVEDBE") = naziv("VrstaIzvedbe", "VI_ID", p("UPP_VRSTAIZVEDBEID"), "VI_NAZIV")
+                                r("FAKTURNAPOVRSINA") = p("UPP_FAKTURNAPOVRSINA")
+                            End If
+                            t.Rows.Add(r)
+                        Next
                     Next
                 End If
                 Dim pogled As New DataSet("DS")
                 pogled.Tables.Add(t)
                 Return New Dictionary(Of String, Object) From {{"", Zip.Spakuj(pogled)}, {"sMessage", ""}}
+            End SyncLock
+        End If
+        If op.Contract = "ICloudReal" AndAlso (op.Name = "Ugovori_Load" OrElse op.Name = "Ugovori_PopulateGrid_Prostori") Then
+            ' A lease contract's edit (Ugovori_Load): the contract, its premises (those Ugovori_Snimi_Poslovni keeps, family
+            ' Ugovori_Poslovni, with the premises' number, name and area and the finish's name), its other services (none kept
+            ' here), two empty reading lists and the meters of its premises; the premises alone for their list.
+            SyncLock _lock
+                Dim prva = Function(porodica As String) As DataTable
+                               Dim k = Kept(firma, porodica, False)
+                               Return If(k Is Nothing OrElse k.Tables.Count = 0, New DataTable(porodica), k.Tables(0))
+                           End Function
+                Dim id = Convert.ToString(ulaz("UgovorID"))
+                Dim pp = prva("PP"), izvedbe = prva("VrstaIzvedbe")
+                Dim prostori As New DataTable("Prostori")
+                For Each c In {"UPP_ID", "UPP_UG_ID", "UPP_PP_ID", "UPP_VRSTAIZVEDBEID"}
+                    prostori.Columns.Add(c, GetType(Integer))
+                Next
+                For Each c In {"UPP_FAKTURNAPOVRSINA", "UPP_CIJENA", "UPP_CIJENAREZ", "UPP_PRIHODPOSTO", "PP_POVRSINA"}
+                    prostori.Columns.Add(c, GetType(Decimal))
+                Next
+                prostori.Columns.Add("PP_BROJ") : prostori.Columns.Add("PP_NAZIV") : prostori.Columns.Add("VI_NAZIV")
+                Dim svoji = prva("Ugovori_Poslovni")
+                For Each u In svoji.Rows.Cast(Of DataRow)().Where(Function(x) svoji.Columns.Contains("UPP_UG_ID") AndAlso Convert.ToString(x("UPP_UG_ID")) = id)
+                    Dim r = prostori.NewRow()
+                    For Each c As DataColumn In svoji.Columns
+                        If prostori.Columns.Contains(c.ColumnName) Then r(c.ColumnName) = u(c)
+                    Next
+                    Dim prostor = If(pp.Columns.Contains("PP_ID"), pp.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("PP_ID")) = Convert.ToString(u("UPP_PP_ID"))), Nothing)
+                    If prostor IsNot Nothing Then r("PP_BROJ") = prostor("PP_BROJ") : r("PP_NAZIV") = prostor("PP_NAZIV") : r("PP_POVRSINA") = prostor("PP_POVRSINA")
+                    If izvedbe.Columns.Contains("VI_ID") Then r("VI_NAZIV") = izvedbe.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("VI_ID")) = Convert.ToString(u("UPP_VRSTAIZVEDBEID"))).Select(Function(x) Convert.ToString(x("VI_NAZIV"))).FirstOrDefault()
+                    prostori.Rows.Add(r)
+                Next
+                Dim pogled As New DataSet("Ugovor")
+                If op.Name = "Ugovori_Load" Then
+                    Dim ugovori = prva("Ugovori")
+                    Dim ugovor = ugovori.Clone()
+                    For Each u In ugovori.Rows.Cast(Of DataRow)().Where(Function(x) ugovori.Columns.Contains("UG_ID") AndAlso Convert.ToString(x("UG_ID")) = id)
+                        ugovor.ImportRow(u)
+                    Next
+                    pogled.Tables.Add(ugovor)
+                End If
+                pogled.Tables.Add(prostori)
+                If op.Name = "Ugovori_Load" Then
+                    For Each lista In {({"Ostale", "OU_ID", "ART_SIFRA", "ART_NAZIV", "OU_IZNOS"}), ({"Prihodi", "IP_ID", "PP_BROJ", "IP_GODINA", "IP_MJESEC", "IP_STANJE"}), ({"Godisnji", "IP_ID", "PP_BROJ", "IP_UREDJAJ", "IP_GODINA", "IP_STANJE", "VrstaUsluge"})}
+                        Dim t = pogled.Tables.Add(lista(0))
+                        For Each c In lista.Skip(1)
+                            t.Columns.Add(c)
+                        Next
+                    Next
+                    Dim brojila = pogled.Tables.Add("Brojila")
+                    brojila.Columns.Add("PP_BROJ") : brojila.Columns.Add("PP_BROJILOSTRUJA")
+                    For Each r As DataRow In prostori.Rows
+                        Dim prostor = If(pp.Columns.Contains("PP_ID"), pp.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("PP_ID")) = Convert.ToString(r("UPP_PP_ID"))), Nothing)
+                        If prostor IsNot Nothing AndAlso pp.Columns.Contains("PP_BROJILOSTRUJA") Then brojila.Rows.Add(prostor("PP_BROJ"), prostor("PP_BROJILOSTRUJA"))
+                    Next
+                End If
+                Return Procitano(op, ulaz, pogled)
             End SyncLock
         End If
         If op.Contract <> "ICloudReal" OrElse Not {"Ugovori_PopulateGrid", "Eurostat_PopulateUgovori", "Eurostat_PopulateEurostat", "EuroStat_Snimi"}.Contains(op.Name) Then Return Nothing

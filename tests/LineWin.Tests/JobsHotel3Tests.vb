@@ -310,4 +310,63 @@ Public Class JobsHotel3Tests
         End Using
     End Sub
 
+    ' The real-estate statistics' premises columns (btnRealExcel): a property with a premises (floor, mark, area) and a kind
+    ' of finish made through their screens, a lease contract on it, and in the contract's edit the premises given to it
+    ' (refused without its finish: the warning); the statistics show the contract's row with the premises, its finish and
+    ' billed area.
+    <Fact>
+    Public Sub RealExcelShowsTheContractsPremisesWithItsFinishAndBilledArea()
+        server.Stop()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, JobsServisTests.Podaci(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+        Using f = JobsServisTests.Glavna()
+            JobsServisTests.RealObjekat(f, "1", "Poslovni centar")
+            Dim p = Otvori(Of PoslovniProstoriForm)(f, f.rpREAL, f.realPoslovni)
+            Klik(p.btnNovi)
+            p.txtBroj.Text = "101"
+            p.txtNaziv.Text = "Ured prizemlje"
+            p.cePovrsina.EditValue = 45.5D
+            p.sbEtaza.EditValue = 2
+            p.txtOznaka.Text = "A-101"
+            p.cboObrJed.EditValue = "1"
+            Assert.Empty(Odgovori(Sub() Klik(p.btnPrintaj)))
+            Klik(p.btnIzlaz)
+            p.Close()
+            For Each par In {Tuple.Create(f.realVrsteDjelatnosti, "Trgovina"), Tuple.Create(f.realVrsteIzvedbe, "Kljuc u ruke")}
+                Dim v = Otvori(Of VrstaDjelatnostiForm)(f, f.rpREAL, par.Item1)
+                Klik(v.btnNovi)
+                CType(v.GCUredi.DataSource, DataTable).Rows(0)(1) = par.Item2
+                Klik(v.btnSnimi)
+                v.Close()
+            Next
+            Dim u = Otvori(Of RealUgovoriForm)(f, f.rpREAL, f.realUgovori)
+            u.GWObjekti.FocusedRowHandle = JobsHotelTests.Redovi(u.GWObjekti).FindIndex(Function(r) CStr(r("OB_ID")) = "1")
+            Klik(u.btnNovi)
+            u.txtBroj.Text = "U-1"
+            u.deDatum.EditValue = Today
+            u.deDatumPocetka.EditValue = Today
+            u.txtPartner.Text = "K1"
+            GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(u.txtPartner, New Object() {EventArgs.Empty})
+            u.cboVrstaDjelatnosti.EditValue = CType(u.cboVrstaDjelatnosti.Properties.DataSource, DataTable).Rows(0)("VD_ID")
+            u.cboVrstaFakturisanja.EditValue = 0S
+            u.cboStatus.EditValue = 1S
+            Assert.Empty(Odgovori(Sub() Klik(u.btnPrintaj)))
+            Assert.Empty(Odgovori(Sub() Klik(u.btnIzmjeni)))
+            u.xTC.SelectedTabPage = u.xTPProstori
+            Klik(u.btnNoviPos)
+            u.cboPoslovni.EditValue = CType(u.cboPoslovni.Properties.DataSource, DataTable).Rows(0)("PP_ID")
+            u.ceFakturnaPovrsina.EditValue = 40D
+            Assert.Single(Odgovori(Sub() Klik(u.btnNoviPos)))
+            u.cboVrstaIzvedbe.EditValue = CType(u.cboVrstaIzvedbe.Properties.DataSource, DataTable).Rows(0)(0)
+            Assert.Empty(Odgovori(Sub() Klik(u.btnNoviPos)))
+            Assert.Equal({"101 Ured prizemlje Kljuc u ruke"}, JobsHotelTests.Redovi(u.GWPoslovni).Select(Function(r) String.Join(" ", r("PP_BROJ"), r("PP_NAZIV"), r("VI_NAZIV"))))
+            u.Close()
+            Dim s = Otvori(Of RealReportForm)(f, f.rpREAL, f.btnRealExcel)
+            Dim red = CType(s.PivotGrid.DataSource, DataTable).Rows.Cast(Of DataRow)().Single()
+            Assert.Equal({"U-1", "Ured prizemlje", "2", "A-101", "Kljuc u ruke"}, {"UGOVOR", "PROSTOR", "ETAZA", "OZNAKA", "VRSTAIZVEDBE"}.Select(Function(k) CStr(red(k))))
+            Assert.Equal({45.5D, 40D}, {CDec(red("POVRSINA")), CDec(red("FAKTURNAPOVRSINA"))})
+            s.Close()
+        End Using
+    End Sub
+
 End Class

@@ -206,7 +206,7 @@ Public Class JobsServisTests
     End Sub
 
     ''' <summary>A property (real estate object) saved through its own screen on the REAL page.</summary>
-    Private Shared Sub RealObjekat(ByVal f As MainForm, ByVal id As String, ByVal naziv As String)
+    Friend Shared Sub RealObjekat(ByVal f As MainForm, ByVal id As String, ByVal naziv As String)
         Dim o = Otvori(Of RealObjektiForm)(f, f.rpREAL, f.realObjekti)
         Klik(o.btnNovi)
         o.txtID.Text = id
