@@ -16,8 +16,8 @@ if [ $# -gt 0 ]; then
   xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$dll" -noshadow -xml "$out/all.xml" "$@" || rc=$?
 else
   for c in $(grep -ho '^Public Class [A-Za-z0-9]*Tests\b' tests/LineWin.Tests/*.vb | awk '{print $3}' | sort); do
-    # A class that hangs (a message box no test answers) is stopped after 15 minutes and counts as failed.
-    timeout -k 30 900 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$dll" -noshadow -xml "$out/$c.xml" -class "LineWin.Tests.$c" || { rc=$?; echo "$c: exit $rc"; }
+    # A class that hangs (a message box no test answers) is stopped after 10 minutes and counts as failed.
+    timeout -k 30 600 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$dll" -noshadow -xml "$out/$c.xml" -class "LineWin.Tests.$c" || { rc=$?; echo "$c: exit $rc"; }
   done
 fi
 python3 - "$out" <<'PY' || true
