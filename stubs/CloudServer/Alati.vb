@@ -14,6 +14,7 @@ Partial Public Class Store
 
     ''' <summary>The answer of an automatic invoices' template operation, or Nothing for any other operation.</summary>
     Private Function Alati(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        If Rutni.Contains(op.Name) Then Return Rute(op, firma, ulaz)
         If Not (op.Contract = "ICloudRMSCH" AndAlso (op.Name = "SaveZag" OrElse op.Name = "SaveSta")) AndAlso Not Sabloni.Contains(op.Name) Then Return Nothing
         Dim vrijednost = Function(k As String) As Object
                              Dim v As Object = Nothing
@@ -200,6 +201,98 @@ Partial Public Class Store
                     Next
             End Select
             Return Procitano(op, ulaz, pogled)
+        End SyncLock
+    End Function
+
+    Private Shared ReadOnly Rutni As String() = {"ListaSvihRuta", "Ruta_Snimi", "Ruta_Brisi", "Vauceri_PopulateGridZag", "Vauceri_LoadZaglavlje"}
+
+    ''' <summary>
+    ''' The CRM routes (CloudRMServisi8) and the vouchers' headers with their issuer's name. A route (Ruta_Snimi) is a
+    ''' representative (a unit of ObrJed: KomercijalistaID), a day and a week with its customers in their visit order (DS:
+    ''' PartnerID, OrderID); RutaID -1 is a new route, another id replaces that route's values and customers. ListaSvihRuta
+    ''' gives the routes (Zaglavlja, the representative's name KomercijalistIme) and their customers (Stavke, each with the
+    ''' partner's name and card values the route's grid shows). The vouchers' list and header (Vauceri_PopulateGridZag,
+    ''' _LoadZaglavlje) are the kept headers with their issuer's (VZ_IZDAVACID) name as Partner.
+    ''' </summary>
+    Private Function Rute(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        Dim vrijednost = Function(k As String) As Object
+                             Dim v As Object = Nothing
+                             ulaz.TryGetValue(k, v)
+                             Return v
+                         End Function
+        SyncLock _lock
+            If op.Name.StartsWith("Vauceri_") Then
+                Dim vauceri = Kept(firma, "VauceriZag", False)
+                If vauceri Is Nothing OrElse vauceri.Tables.Count = 0 Then Return Nothing
+                Dim pogled As New DataSet("VauceriZag")
+                Dim t = vauceri.Tables(0).Clone()
+                If Not t.Columns.Contains("Partner") Then t.Columns.Add("Partner")
+                For Each r As DataRow In vauceri.Tables(0).Rows
+                    If op.Name = "Vauceri_LoadZaglavlje" AndAlso Convert.ToString(r(0)) <> Convert.ToString(vrijednost("ZagID")) Then Continue For
+                    t.ImportRow(r)
+                    t.Rows(t.Rows.Count - 1)("Partner") = NazivPartnera(firma, If(t.Columns.Contains("VZ_IZDAVACID"), r("VZ_IZDAVACID"), ""))
+                Next
+                pogled.Tables.Add(t)
+                Return Procitano(op, ulaz, pogled)
+            End If
+            Dim ds = Kept(firma, "CRMRute", True)
+            If ds.Tables.Count = 0 Then
+                Dim z = ds.Tables.Add("Zaglavlja")
+                z.Columns.Add("RutaID", GetType(Integer)) : z.Columns.Add("KomercijalistaID") : z.Columns.Add("Dan", GetType(Short)) : z.Columns.Add("Sedmica", GetType(Short))
+                Dim s = ds.Tables.Add("Stavke")
+                s.Columns.Add("RS_ID", GetType(Integer)) : s.Columns.Add("RutaID", GetType(Integer)) : s.Columns.Add("PartnerID") : s.Columns.Add("OrderID", GetType(Integer))
+            End If
+            Dim zag = ds.Tables("Zaglavlja")
+            Dim sta = ds.Tables("Stavke")
+            Select Case op.Name
+                Case "Ruta_Snimi"
+                    Dim id = CInt(vrijednost("RutaID"))
+                    Dim red = If(id > 0, zag.Select("RutaID = " & id).FirstOrDefault(), Nothing)
+                    If red Is Nothing Then
+                        id = If(zag.Rows.Count = 0, 1, zag.Rows.Cast(Of DataRow)().Max(Function(r) CInt(r("RutaID"))) + 1)
+                        red = zag.Rows.Add(id)
+                    End If
+                    red("KomercijalistaID") = vrijednost("KomercijalistaID") : red("Dan") = vrijednost("Dan") : red("Sedmica") = vrijednost("Sedmica")
+                    For Each r In sta.Select("RutaID = " & id)
+                        sta.Rows.Remove(r)
+                    Next
+                    Dim kupci = TryCast(vrijednost("DS"), DataSet)
+                    If kupci IsNot Nothing AndAlso kupci.Tables.Count > 0 Then
+                        For Each r As DataRow In kupci.Tables(0).Rows
+                            sta.Rows.Add(If(sta.Rows.Count = 0, 1, sta.Rows.Cast(Of DataRow)().Max(Function(x) CInt(x("RS_ID"))) + 1), id, r("PartnerID"), If(IsDBNull(r("OrderID")), CObj(DBNull.Value), CInt(r("OrderID"))))
+                        Next
+                    End If
+                    Return New Dictionary(Of String, Object) From {{"", id}, {"sMsg", ""}}
+                Case "Ruta_Brisi"
+                    For Each r In zag.Select("RutaID = " & CInt(vrijednost("ID"))).Concat(sta.Select("RutaID = " & CInt(vrijednost("ID")))).ToList()
+                        r.Table.Rows.Remove(r)
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", ""}}
+            End Select
+            Dim lista As New DataSet("RuteDS")
+            Dim zaglavlja = zag.Copy()
+            zaglavlja.Columns.Add("KomercijalistIme")
+            Dim jedinice = Kept(firma, "ObrJed", False)
+            For Each r As DataRow In zaglavlja.Rows
+                Dim oj = If(jedinice Is Nothing OrElse jedinice.Tables.Count = 0, Nothing, jedinice.Tables(0).Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("OJ_ID")) = Convert.ToString(r("KomercijalistaID"))))
+                r("KomercijalistIme") = If(oj Is Nothing, "", Convert.ToString(oj("OJ_NAZIV")))
+            Next
+            Dim stavke = sta.Copy()
+            Dim kartica = {"P_TIPPARTNERA", "P_CENTRALAKUPCA", "P_RANG", "P_LATITUDE", "P_LONGITUDE", "P_POVRSINA"}
+            stavke.Columns.Add("PartnerNaziv")
+            For Each k In kartica
+                stavke.Columns.Add(k)
+            Next
+            Dim partneri = Kept(firma, "Partneri", False)
+            For Each r As DataRow In stavke.Rows
+                r("PartnerNaziv") = NazivPartnera(firma, r("PartnerID"))
+                Dim p = If(partneri Is Nothing OrElse partneri.Tables.Count = 0, Nothing, partneri.Tables(0).Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("P_SIFRA")) = Convert.ToString(r("PartnerID"))))
+                For Each k In kartica.Where(Function(x) p IsNot Nothing AndAlso p.Table.Columns.Contains(x))
+                    r(k) = p(k)
+                Next
+            Next
+            lista.Tables.Add(zaglavlja) : lista.Tables.Add(stavke)
+            Return New Dictionary(Of String, Object) From {{"", lista}}
         End SyncLock
     End Function
 

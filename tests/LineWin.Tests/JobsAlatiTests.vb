@@ -19,7 +19,7 @@ Public Class JobsAlatiTests
 
     ' What the documents start from and the program has no save of (as JobsFaktureTests): a wholesale warehouse (1) with the
     ' signed-in user's right, the unit, the articles' prices there, the tariff and the company's record; the server's seed.
-    Private Shared Function Podaci() As String
+    Friend Shared Function Podaci() As String
         Dim folder = Path.Combine(Path.GetTempPath(), "JobsAlati_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         Dim pisi = Sub(porodica As String, tabela As String, kolone As String(), redovi As Object()())
@@ -44,7 +44,7 @@ Public Class JobsAlatiTests
     End Function
 
     ' The buyer, the buyers' account and the two articles, saved through the program's own code-list saves.
-    Private Shared Sub Sifre()
+    Friend Shared Sub Sifre()
         OsvjeziMojaFirma(gFirmaGUID)
         classSklad.QueueSklad(1)
         classSklad.QueueSkladUserRights(1)
@@ -80,7 +80,7 @@ Public Class JobsAlatiTests
     End Sub
 
     ' A field as a person fills it: the text, then leaving the field (Validating, Validated).
-    Private Shared Function Unesi(ByVal polje As Control, ByVal tekst As String) As Boolean
+    Friend Shared Function Unesi(ByVal polje As Control, ByVal tekst As String) As Boolean
         polje.Text = tekst
         Dim e As New CancelEventArgs()
         GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(polje, New Object() {e})
@@ -93,17 +93,17 @@ Public Class JobsAlatiTests
     End Sub
 
     ''' <summary>Runs a form's Load, which a shown main window's MDI child gets (the test's main window stays hidden).</summary>
-    Private Shared Function Ucitaj(Of T As Form)(ByVal forma As T) As T
+    Friend Shared Function Ucitaj(Of T As Form)(ByVal forma As T) As T
         GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(forma, New Object() {EventArgs.Empty})
         Return forma
     End Function
 
-    Private Shared Function Pokreni(Of T As Form)(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As T
+    Friend Shared Function Pokreni(Of T As Form)(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As T
         Return Ucitaj(Otvori(Of T)(f, strana, komanda))
     End Function
 
     ''' <summary>Runs the call, closes each modal window it opens and gives their texts.</summary>
-    Private Shared Function TekstoviPoruka(ByVal poziv As Action) As List(Of String)
+    Friend Shared Function TekstoviPoruka(ByVal poziv As Action) As List(Of String)
         Dim tekstovi As New List(Of String)
         Dim zatvoreni As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
         Using t As New Timer With {.Interval = 100}
@@ -200,7 +200,7 @@ Public Class JobsAlatiTests
     End Sub
 
     ''' <summary>Runs the call, answers each message box it opens (yes to a question, else closes it) and gives their texts.</summary>
-    Private Shared Function Odgovori(ByVal poziv As Action) As List(Of String)
+    Friend Shared Function Odgovori(ByVal poziv As Action) As List(Of String)
         Dim lista As New List(Of String)
         Using t As New Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()
@@ -345,7 +345,7 @@ Public Class JobsAlatiTests
     ''' Runs the call; the file dialog it opens (the document manager's OpenDLG) gets the file's path and its Open button
     ''' as a person picks the file, each message box is closed; gives the message boxes' texts.
     ''' </summary>
-    Private Shared Function IzaberiDatoteku(ByVal putanja As String, ByVal poziv As Action) As List(Of String)
+    Friend Shared Function IzaberiDatoteku(ByVal putanja As String, ByVal poziv As Action) As List(Of String)
         Dim poruke As New List(Of String)
         Dim polje = Function(ime As String) CType(GetType(FileDialog).GetField(ime, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(classDocumentManager.OpenDLG), Control)
         Using t As New Timer With {.Interval = 100}

@@ -1,0 +1,154 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports LineWin
+
+' More jobs of the AL page (tools) and of the code lists it shares: the ribbon click of MainForm opens the screen, the
+' screen takes its input, and the stand-in cloud server (stubs/CloudServer, in-process on 127.0.0.1) keeps and answers
+' what was sent. The start and seed are JobsAlatiTests' (a wholesale warehouse, the unit 1 Centrala, buyer K1, A1-A3).
+Public Class JobsAlati2Tests
+    Implements IDisposable
+
+    Private ReadOnly server As CloudServer.Server
+
+    Public Sub New()
+        Prijavi()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, JobsAlatiTests.Podaci(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        server.Stop()
+    End Sub
+
+    ''' <summary>A second partner (K2), saved as PartneriForm saves one.</summary>
+    Private Shared Sub DrugiPartner()
+        classPartneri.QueuePartneri(1)
+        Dim p = classPartneri.cachePartneri.NewRow
+        p("P_SIFRA") = "K2" : p("P_NAZIV") = "Market d.o.o." : p("P_TIP") = 254 : p("P_Aktivno") = 1
+        Call New classPartneri().SnimiAsync(True, p)
+        Assert.True(SacekajDok(Function()
+                                   classPartneri.QueuePartneri(1)
+                                   Return classPartneri.cachePartneri.Rows.Find("K2") IsNot Nothing
+                               End Function))
+    End Sub
+
+    ' The CRM routes (ALCRMMenu -> ALCRMRute -> CRMRuteForm): a route without its day is refused; Monday of week 1 of the
+    ' representative 1 with K2 then K1 ticked, and Friday of week 2 with K1, are saved; the list names the representative
+    ' and each route's customers in their order with their names; the second route is deleted (yes) and the reopened
+    ' screen lists the first alone.
+    <Fact>
+    Public Sub CrmRoutesSaveTwoRoutesWithTheirCustomersInOrderAndWarnOfAMissingDay()
+        JobsAlatiTests.Sifre()
+        DrugiPartner()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim r = JobsAlatiTests.Pokreni(Of CRMRuteForm)(f, f.rpALATI, f.ALCRMRute)
+            Assert.Equal(0, r.gvZag.RowCount)
+            Dim oznaci = Sub(sifra As String)
+                             Dim red = r.GView.LocateByValue(0, r.colP_SIFRA, sifra)
+                             r.GView.SetRowCellValue(red, r.colSelect, "True")
+                             r.GView.SelectRow(red)
+                         End Sub
+            For Each ruta In {({"0", "1", "K2", "K1"}), ({"4", "2", "K1"})}
+                Klik(r.btnNovi)
+                Assert.True(JobsAlatiTests.Unesi(r.txtObrJed, "1"))
+                Assert.Equal("Centrala", r.lbnObrJed.Text)
+                r.cboSedmica.SelectedIndex = CInt(ruta(1)) - 1
+                If ruta(0) = "0" Then Assert.Equal(1, ZatvoriPoruke(Sub() Klik(r.btnPrintaj)))
+                r.cboDani.SelectedIndex = CInt(ruta(0))
+                For Each sifra In ruta.Skip(2)
+                    oznaci(sifra)
+                Next
+                Dim poruke = JobsAlatiTests.TekstoviPoruka(Sub() Klik(r.btnPrintaj))
+                Assert.True(poruke.Count = 0, String.Join(Environment.NewLine, poruke))
+            Next
+            Assert.Equal(2, r.gvZag.RowCount)
+            Dim ds = CType(r.GCC.DataSource, DataTable).DataSet
+            Assert.Equal({"1|1|Centrala", "5|2|Centrala"}, ds.Tables("Zaglavlja").Rows.Cast(Of DataRow)().Select(Function(x) x("Dan") & "|" & x("Sedmica") & "|" & x("KomercijalistIme")).OrderBy(Function(x) x).ToArray())
+            Dim ponedjeljak = ds.Tables("Zaglavlja").Select("Dan = 1")(0)
+            Assert.Equal({"1 K2 Market d.o.o.", "2 K1 Kupac d.o.o."}, ponedjeljak.GetChildRows("ZagSta").Select(Function(x) x("OrderID") & " " & x("PartnerID") & " " & x("PartnerNaziv")).OrderBy(Function(x) x).ToArray())
+            r.gvZag.FocusedRowHandle = r.gvZag.LocateByValue(0, r.colDan, 5S)
+            Assert.Equal(1, JobsAlatiTests.Odgovori(Sub() Klik(r.btnBrisi)).Count)
+            Assert.Equal(1, r.gvZag.RowCount)
+            r.Close()
+            r = JobsAlatiTests.Pokreni(Of CRMRuteForm)(f, f.rpALATI, f.ALCRMRute)
+            Assert.Equal(1, r.gvZag.RowCount)
+            Assert.Equal(1, CInt(r.gvZag.GetRowCellValue(0, r.colDan)))
+            ' The route's editor ticks its customers again, in their order.
+            Klik(r.btnIzmjeni)
+            Dim tabela = CType(r.GCPartneri.DataSource, DataTable)
+            Assert.Equal({"K1 2", "K2 1"}, tabela.Select("SelectID = 'True'").Select(Function(x) x("P_SIFRA") & " " & x("OrderID")).OrderBy(Function(x) x).ToArray())
+            Klik(r.btnIzlaz)
+            r.Close()
+        End Using
+    End Sub
+
+    ' The policies' editor (SIFPoslovnePolitike -> PolitikeForm(0)): a policy without a name is refused; two customers'
+    ' policies (5 % wholesale, 10 % retail) are saved; the reopened screen lists both with their discounts, the suppliers'
+    ' policies (SIFPoslovnePolitikeDOB) none.
+    <Fact>
+    Public Sub PolicyEditorSavesTwoCustomerPoliciesAndWarnsOfAMissingName()
+        classPolitike.QueuePolitike_Stream(1)
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim p = JobsAlatiTests.Pokreni(Of PolitikeForm)(f, f.rpSIF, f.SIFPoslovnePolitike)
+            Assert.Equal(0, p.GView.RowCount)
+            Klik(p.btnNovi)
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(p.btnSnimi)))
+            For Each pol In {({"Rabat veleprodaja", "5", "0"}), ({"Akcija maloprodaja", "0", "10"})}
+                Klik(p.btnNovi)
+                p.POL_NAZIV_2.Text = pol(0)
+                p.POL_VP_2.EditValue = CDec(pol(1))
+                p.POL_MP_2.EditValue = CDec(pol(2))
+                Dim poruke = JobsAlatiTests.TekstoviPoruka(Sub() Klik(p.btnSnimi))
+                Assert.True(poruke.Count = 0, String.Join(Environment.NewLine, poruke))
+            Next
+            Assert.Equal(2, p.GView.RowCount)
+            Klik(p.btnIzlaz)
+            p = JobsAlatiTests.Pokreni(Of PolitikeForm)(f, f.rpSIF, f.SIFPoslovnePolitike)
+            Assert.Equal({"Akcija maloprodaja|0|10", "Rabat veleprodaja|5|0"}, Enumerable.Range(0, p.GView.RowCount).Select(Function(i) p.GView.GetRowCellValue(i, "POL_NAZIV") & "|" & CDec(p.GView.GetRowCellValue(i, "POL_VP")) & "|" & CDec(p.GView.GetRowCellValue(i, "POL_MP"))).OrderBy(Function(x) x).ToArray())
+            Klik(p.btnIzlaz)
+            p = JobsAlatiTests.Pokreni(Of PolitikeForm)(f, f.rpSIF, f.SIFPoslovnePolitikeDOB)
+            Assert.Equal(0, p.GView.RowCount)
+            Klik(p.btnIzlaz)
+        End Using
+    End Sub
+
+    ' The vouchers (SIFVauceri -> VauceriForm) name their issuer: a voucher of K1 and one of K2 are saved; the reopened
+    ' screen lists each with its issuer's name, and the header's editor shows it.
+    <Fact>
+    Public Sub VouchersListAndLoadTheirIssuersName()
+        JobsAlatiTests.Sifre()
+        DrugiPartner()
+        classSklad.QueueSklad(1)
+        classSklad.QueueSkladUserRights(1)
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim v = JobsAlatiTests.Pokreni(Of VauceriForm)(f, f.rpSIF, f.SIFVauceri)
+            For Each vaucer In {({"Bon 20", "K1"}), ({"Bon 50", "K2"})}
+                Klik(v.btnNovoZaglavlje)
+                v.txtNaziv.Text = vaucer(0)
+                v.ceVrijednost.EditValue = 20D
+                v.deVrijediOd.EditValue = New Date(2026, 1, 1)
+                v.deVrijediDo.EditValue = New Date(2026, 12, 31)
+                v.GViewSklad.SelectRow(0)
+                ZatvoriPoruke(Sub() JobsAlatiTests.Unesi(v.txtIzdavac, vaucer(1)))
+                Dim poruke = JobsAlatiTests.TekstoviPoruka(Sub() Klik(v.btnSnimiZag))
+                Assert.True(poruke.Count = 0, String.Join(Environment.NewLine, poruke))
+                Assert.True(SacekajDok(Function() Enumerable.Range(0, v.GVZag.RowCount).All(Function(i) CInt(v.GVZag.GetRowCellValue(i, v.colVZ_ID)) > 0)))
+            Next
+            Sacekaj(5)
+            v.Close()
+            v = JobsAlatiTests.Pokreni(Of VauceriForm)(f, f.rpSIF, f.SIFVauceri)
+            Assert.True(SacekajDok(Function() v.GVZag.RowCount = 2))
+            Assert.Equal({"Bon 20|Kupac d.o.o.", "Bon 50|Market d.o.o."}, Enumerable.Range(0, 2).Select(Function(i) v.GVZag.GetRowCellValue(i, v.colVZ_NAZIV) & "|" & v.GVZag.GetRowCellValue(i, v.colPartner)).OrderBy(Function(x) x).ToArray())
+            v.GVZag.FocusedRowHandle = v.GVZag.LocateByValue(0, v.colVZ_NAZIV, "Bon 50")
+            Klik(v.btnIzmjeniZaglavlje)
+            Assert.Equal("K2", v.txtIzdavac.Text)
+            Assert.Equal("Market d.o.o.", v.lbnIzdavac.Text)
+            Klik(v.btnOtkaziZag)
+            v.Close()
+        End Using
+    End Sub
+
+End Class
