@@ -204,7 +204,7 @@ Partial Public Class Store
         End SyncLock
     End Function
 
-    Private Shared ReadOnly Rutni As String() = {"ListaSvihRuta", "Ruta_Snimi", "Ruta_Brisi", "Vauceri_PopulateGridZag", "Vauceri_LoadZaglavlje"}
+    Private Shared ReadOnly Rutni As String() = {"ListaSvihRuta", "Ruta_Snimi", "Ruta_Brisi", "Vauceri_PopulateGridZag", "Vauceri_LoadZaglavlje", "Vitrine_PopulateGrid", "Vitrine_Snimi", "Vitrine_Brisi"}
 
     ''' <summary>
     ''' The CRM routes (CloudRMServisi8) and the vouchers' headers with their issuer's name. A route (Ruta_Snimi) is a
@@ -212,7 +212,9 @@ Partial Public Class Store
     ''' PartnerID, OrderID); RutaID -1 is a new route, another id replaces that route's values and customers. ListaSvihRuta
     ''' gives the routes (Zaglavlja, the representative's name KomercijalistIme) and their customers (Stavke, each with the
     ''' partner's name and card values the route's grid shows). The vouchers' list and header (Vauceri_PopulateGridZag,
-    ''' _LoadZaglavlje) are the kept headers with their issuer's (VZ_IZDAVACID) name as Partner.
+    ''' _LoadZaglavlje) are the kept headers with their issuer's (VZ_IZDAVACID) name as Partner. The CRM showcases
+    ''' (CloudRM6 Vitrine_Snimi: ID -1 a new one, else that one's values) are listed (Vitrine_PopulateGrid) with the card of
+    ''' the partner they stand at (VIT_Smjestaj): its name P_NAZIV and contact columns.
     ''' </summary>
     Private Function Rute(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
         Dim vrijednost = Function(k As String) As Object
@@ -234,6 +236,50 @@ Partial Public Class Store
                 Next
                 pogled.Tables.Add(t)
                 Return Procitano(op, ulaz, pogled)
+            End If
+            If op.Name.StartsWith("Vitrine_") Then
+                Dim vitrine = Kept(firma, "CRMVitrine", True)
+                If vitrine.Tables.Count = 0 Then
+                    Dim t = vitrine.Tables.Add("tblVitrine")
+                    t.Columns.Add("VIT_ID", GetType(Integer))
+                    For Each k In {"VIT_SerBr", "VIT_Vrsta", "VIT_Tip", "VIT_Status", "VIT_Smjestaj", "VIT_Napomena"}
+                        t.Columns.Add(k)
+                    Next
+                End If
+                Dim v = vitrine.Tables(0)
+                Select Case op.Name
+                    Case "Vitrine_Snimi"
+                        Dim id = CInt(vrijednost("ID"))
+                        Dim red = If(id > 0, v.Select("VIT_ID = " & id).FirstOrDefault(), Nothing)
+                        If red Is Nothing Then
+                            id = If(v.Rows.Count = 0, 1, v.Rows.Cast(Of DataRow)().Max(Function(r) CInt(r("VIT_ID"))) + 1)
+                            red = v.Rows.Add(id)
+                        End If
+                        For Each k In {"SerBr", "Vrsta", "Tip", "Status", "Smjestaj", "Napomena"}
+                            red("VIT_" & k) = vrijednost(k)
+                        Next
+                        Return New Dictionary(Of String, Object) From {{"", id}, {"sMsg", ""}}
+                    Case "Vitrine_Brisi"
+                        For Each r In v.Select("VIT_ID = " & CInt(vrijednost("ID")))
+                            v.Rows.Remove(r)
+                        Next
+                        Return New Dictionary(Of String, Object) From {{"", ""}}
+                End Select
+                Dim popis As New DataSet("Vitrine")
+                Dim t2 = v.Copy()
+                Dim karta = {"P_NAZIV", "P_KONTAKTOSOBA", "P_TEL", "P_MOB", "P_EMAIL", "P_DIREKTOR", "P_NAPOMENA", "P_UPOZORENJE", "P_TIPPARTNERA"}
+                For Each k In karta
+                    t2.Columns.Add(k)
+                Next
+                Dim svi = Kept(firma, "Partneri", False)
+                For Each r As DataRow In t2.Rows
+                    Dim p = If(svi Is Nothing OrElse svi.Tables.Count = 0, Nothing, svi.Tables(0).Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("P_SIFRA")) = Convert.ToString(r("VIT_Smjestaj"))))
+                    For Each k In karta.Where(Function(x) p IsNot Nothing AndAlso p.Table.Columns.Contains(x))
+                        r(k) = p(k)
+                    Next
+                Next
+                popis.Tables.Add(t2)
+                Return New Dictionary(Of String, Object) From {{"", popis}, {"sMsg", ""}}
             End If
             Dim ds = Kept(firma, "CRMRute", True)
             If ds.Tables.Count = 0 Then

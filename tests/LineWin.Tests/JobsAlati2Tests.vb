@@ -83,6 +83,118 @@ Public Class JobsAlati2Tests
         End Using
     End Sub
 
+    ' The CRM showcases (ALCRMMenu -> ALCRMVitrine -> CRMVitrineForm): a showcase without the partner it stands at is
+    ' refused; V-001 at K1 and V-002 at K2 are saved and listed with their partner's name; V-002's status is changed; the
+    ' reopened screen lists both, V-002 with its new status; V-001 is deleted (yes).
+    <Fact>
+    Public Sub CrmShowcasesSaveTwoAtTheirPartnersAnEditAndWarnOfAMissingPartner()
+        JobsAlatiTests.Sifre()
+        DrugiPartner()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim v = JobsAlatiTests.Pokreni(Of CRMVitrineForm)(f, f.rpALATI, f.ALCRMVitrine)
+            Assert.Equal(0, v.GView.RowCount)
+            For Each vitrina In {({"V-001", "K1"}), ({"V-002", "K2"})}
+                Klik(v.btnNovi)
+                v.txtVIT_SerBr.Text = vitrina(0)
+                v.MRUVIT_Vrsta.Text = "Rashladna"
+                v.MRUVIT_Status.Text = "Aktivna"
+                If vitrina(1) = "K1" Then Assert.Equal(1, ZatvoriPoruke(Sub() Klik(v.btnPrintaj)))
+                v.GLEPartneri.EditValue = vitrina(1)
+                Dim poruke = JobsAlatiTests.TekstoviPoruka(Sub() Klik(v.btnPrintaj))
+                Assert.True(poruke.Count = 0, String.Join(Environment.NewLine, poruke))
+            Next
+            Assert.Equal({"V-001|Kupac d.o.o.", "V-002|Market d.o.o."}, Enumerable.Range(0, v.GView.RowCount).Select(Function(i) v.GView.GetRowCellValue(i, v.colVIT_SerBr) & "|" & v.GView.GetRowCellValue(i, v.colPARTNER)).OrderBy(Function(x) x).ToArray())
+            v.GView.FocusedRowHandle = v.GView.LocateByValue(0, v.colVIT_SerBr, "V-002")
+            Klik(v.btnIzmjeni)
+            Assert.Equal("V-002", v.txtVIT_SerBr.Text)
+            v.MRUVIT_Status.Text = "Na servisu"
+            Klik(v.btnPrintaj)
+            Klik(v.btnIzlaz)
+            v = JobsAlatiTests.Pokreni(Of CRMVitrineForm)(f, f.rpALATI, f.ALCRMVitrine)
+            Assert.Equal({"V-001|Aktivna|K1", "V-002|Na servisu|K2"}, Enumerable.Range(0, v.GView.RowCount).Select(Function(i) v.GView.GetRowCellValue(i, v.colVIT_SerBr) & "|" & v.GView.GetRowCellValue(i, v.colVIT_Status) & "|" & v.GView.GetRowCellValue(i, v.colVIT_Smjestaj)).OrderBy(Function(x) x).ToArray())
+            v.GView.FocusedRowHandle = v.GView.LocateByValue(0, v.colVIT_SerBr, "V-001")
+            Assert.Equal(1, JobsAlatiTests.Odgovori(Sub() Klik(v.btnBrisi)).Count)
+            Assert.Equal(1, v.GView.RowCount)
+            Klik(v.btnIzlaz)
+            v = JobsAlatiTests.Pokreni(Of CRMVitrineForm)(f, f.rpALATI, f.ALCRMVitrine)
+            Assert.Equal("V-002", v.GView.GetRowCellValue(0, v.colVIT_SerBr))
+            Assert.Equal(1, v.GView.RowCount)
+            Klik(v.btnIzlaz)
+        End Using
+    End Sub
+
+    ''' <summary>Every control inside c.</summary>
+    Private Shared Iterator Function Kontrole(ByVal c As Control) As IEnumerable(Of Control)
+        For Each d As Control In c.Controls
+            Yield d
+            For Each x In Kontrole(d)
+                Yield x
+            Next
+        Next
+    End Function
+
+    ''' <summary>
+    ''' Runs the call; the first modal window it opens (an input box, a save dialog) gets the text in its editable field and
+    ''' its accepting button pressed as a person does; gives the number of such windows.
+    ''' </summary>
+    Private Shared Function UpisiUProzor(ByVal tekst As String, ByVal poziv As Action) As Integer
+        Dim broj = 0
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim m = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal AndAlso x.Visible)
+                                   If m Is Nothing Then Exit Sub
+                                   broj += 1
+                                   Dim polje = Kontrole(m).FirstOrDefault(Function(c) (TypeOf c Is TextBox AndAlso Not CType(c, TextBox).ReadOnly) OrElse (TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown))
+                                   polje.Text = tekst
+                                   Dim dugme = Kontrole(m).OfType(Of Button)().First(Function(b) b.DialogResult = DialogResult.OK OrElse {"OK", "Save", "Open"}.Contains(b.Text.Replace("&", "")))
+                                   dugme.PerformClick()
+                               End Sub
+            t.Start()
+            poziv()
+            t.Stop()
+        End Using
+        Return broj
+    End Function
+
+    ' The document manager (ALDocumnetManager -> DocumentManager) beyond the upload: an offer uploaded into the contracts'
+    ' folder gets its description (the input box), is saved to a file on disk (Save as) with its bytes, the folders are
+    ' synchronised (no message); the reopened screen lists the offer with its description.
+    <Fact>
+    Public Sub DocumentManagerDescribesADocumentAndSavesItToDisk()
+        Dim folder = Path.Combine(Path.GetTempPath(), "JobsAlati2Dok_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        File.WriteAllText(Path.Combine(folder, "ponuda.txt"), "Ponuda za 2027")
+        File.WriteAllText(Path.Combine(folder, "uvjeti.txt"), "Uvjeti isporuke")
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim d = JobsAlatiTests.Pokreni(Of DocumentManager)(f, f.rpALATI, f.ALDocumnetManager)
+            Dim u = d.Handle
+            Dim uUgovore = Sub()
+                               For i = 1 To 20
+                                   If Convert.ToString(d.TLV.FocusedNode.GetValue("Direktorij")) = "Ugovori" Then Exit For
+                                   d.TLV.MoveNext()
+                               Next
+                           End Sub
+            uUgovore()
+            For Each ime In {"ponuda.txt", "uvjeti.txt"}
+                Assert.Equal(0, JobsAlatiTests.IzaberiDatoteku(Path.Combine(folder, ime), Sub() Klik(d.btnUpload)).Count)
+            Next
+            d.GView.FocusedRowHandle = d.GView.LocateByValue(0, d.colNaziv, "ponuda.txt")
+            Assert.Equal(1, UpisiUProzor("Ponuda kupcu K1", Sub() Klik(d.btnOpis)))
+            Assert.Equal("Ponuda kupcu K1", d.GView.GetFocusedRowCellValue("Opis"))
+            Dim kopija = Path.Combine(folder, "kopija_ponude.txt")
+            Assert.Equal(1, UpisiUProzor(kopija, Sub() Klik(d.btnSnimiKao)))
+            Assert.Equal("Ponuda za 2027", File.ReadAllText(kopija))
+            Assert.Equal(0, JobsAlatiTests.TekstoviPoruka(Sub() Klik(d.btnSync)).Count)
+            d.Close()
+            d = JobsAlatiTests.Pokreni(Of DocumentManager)(f, f.rpALATI, f.ALDocumnetManager)
+            uUgovore()
+            Assert.Equal({"ponuda.txt|Ponuda kupcu K1", "uvjeti.txt|"}, Enumerable.Range(0, d.GView.RowCount).Select(Function(i) d.GView.GetRowCellValue(i, d.colNaziv) & "|" & d.GView.GetRowCellValue(i, "Opis")).OrderBy(Function(x) x).ToArray())
+            d.Close()
+        End Using
+    End Sub
+
     ' The policies' editor (SIFPoslovnePolitike -> PolitikeForm(0)): a policy without a name is refused; two customers'
     ' policies (5 % wholesale, 10 % retail) are saved; the reopened screen lists both with their discounts, the suppliers'
     ' policies (SIFPoslovnePolitikeDOB) none.
