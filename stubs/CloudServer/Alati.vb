@@ -14,7 +14,7 @@ Partial Public Class Store
 
     ''' <summary>The answer of an automatic invoices' template operation, or Nothing for any other operation.</summary>
     Private Function Alati(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
-        If Rutni.Contains(op.Name) Then Return Rute(op, firma, ulaz)
+        If CrmOperacije.Contains(op.Name) Then Return Crm(op, firma, ulaz)
         If Not (op.Contract = "ICloudRMSCH" AndAlso (op.Name = "SaveZag" OrElse op.Name = "SaveSta")) AndAlso Not Sabloni.Contains(op.Name) Then Return Nothing
         Dim vrijednost = Function(k As String) As Object
                              Dim v As Object = Nothing
@@ -204,7 +204,7 @@ Partial Public Class Store
         End SyncLock
     End Function
 
-    Private Shared ReadOnly Rutni As String() = {"ListaSvihRuta", "Ruta_Snimi", "Ruta_Brisi", "Vauceri_PopulateGridZag", "Vauceri_LoadZaglavlje", "Vitrine_PopulateGrid", "Vitrine_Snimi", "Vitrine_Brisi"}
+    Private Shared ReadOnly CrmOperacije As String() = {"CRM_VrstaDokumenta_Journal", "ListaSvihRuta", "Ruta_Snimi", "Ruta_Brisi", "Vauceri_PopulateGridZag", "Vauceri_LoadZaglavlje", "Vitrine_PopulateGrid", "Vitrine_Snimi", "Vitrine_Brisi"}
 
     ''' <summary>
     ''' The CRM routes (CloudRMServisi8) and the vouchers' headers with their issuer's name. A route (Ruta_Snimi) is a
@@ -214,9 +214,10 @@ Partial Public Class Store
     ''' partner's name and card values the route's grid shows). The vouchers' list and header (Vauceri_PopulateGridZag,
     ''' _LoadZaglavlje) are the kept headers with their issuer's (VZ_IZDAVACID) name as Partner. The CRM showcases
     ''' (CloudRM6 Vitrine_Snimi: ID -1 a new one, else that one's values) are listed (Vitrine_PopulateGrid) with the card of
-    ''' the partner they stand at (VIT_Smjestaj): its name P_NAZIV and contact columns.
+    ''' the partner they stand at (VIT_Smjestaj): its name P_NAZIV and contact columns. The CRM journal of a kind of
+    ''' documents (CloudArtikli CRM_VrstaDokumenta_Journal) lists the kept goods documents' lines of that kind.
     ''' </summary>
-    Private Function Rute(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+    Private Function Crm(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
         Dim vrijednost = Function(k As String) As Object
                              Dim v As Object = Nothing
                              ulaz.TryGetValue(k, v)
@@ -236,6 +237,32 @@ Partial Public Class Store
                 Next
                 pogled.Tables.Add(t)
                 Return Procitano(op, ulaz, pogled)
+            End If
+            If op.Name = "CRM_VrstaDokumenta_Journal" Then
+                ' The journal of a kind of documents (VD: the headers' RMZ_VD): each line of the kept goods
+                ' documents of that kind with its document's number, date, warehouse and partner's name, the article's name
+                ' and barcode (of the kept barcodes, if any), quantities and prices.
+                Dim robno = Kept(firma, "Robno", True)
+                Dim robnaZaglavlja = RobnaTabela(robno, "tblRMZag")
+                Dim t As New DataTable("Journal")
+                For Each k In {"DOK", "DATUM", "BARKOD", "SIFRA", "NAZIV", "ULAZ", "IZLAZ", "VPC", "NC", "MPC", "SKLADISTE", "PARTNER"}
+                    t.Columns.Add(k, If(k = "DATUM", GetType(Date), If({"ULAZ", "IZLAZ", "VPC", "NC", "MPC"}.Contains(k), GetType(Decimal), GetType(String))))
+                Next
+                Dim artikli = Kept(firma, "Artikli", False)
+                Dim barkodovi = Kept(firma, "Barkodovi", False)
+                Dim broj = Function(r As DataRow, k As String) If(r.Table.Columns.Contains(k) AndAlso Not IsDBNull(r(k)), CDec(r(k)), 0D)
+                For Each z As DataRow In robnaZaglavlja.Rows
+                    If Convert.ToString(z("RMZ_VD")) <> Convert.ToString(vrijednost("VD")) Then Continue For
+                    For Each s In RobnaTabela(robno, "tblRMSta").Select("RMZ_ID = " & CInt(z("RMZ_ID")))
+                        Dim sifra = Convert.ToString(s("RMS_SIFRA"))
+                        Dim a = If(artikli Is Nothing OrElse artikli.Tables.Count = 0, Nothing, artikli.Tables(0).Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("ART_SIFRA")) = sifra))
+                        Dim b = If(barkodovi Is Nothing OrElse barkodovi.Tables.Count = 0 OrElse Not barkodovi.Tables(0).Columns.Contains("ART_BARKOD"), Nothing, barkodovi.Tables(0).Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("ART_SIFRA")) = sifra))
+                        t.Rows.Add(z("RMZ_DOK"), z("RMZ_DATDOK"), If(b Is Nothing, "", b("ART_BARKOD")), sifra, If(a Is Nothing, "", a("ART_NAZIV")), broj(s, "RMS_ULAZ"), broj(s, "RMS_IZLAZ"), broj(s, "RMS_VPC"), broj(s, "RMS_NC"), broj(s, "RMS_MPC"), z("RMZ_SKLADISTE"), NazivPartnera(firma, z("RMZ_PARTNER")))
+                    Next
+                Next
+                Dim dnevnik As New DataSet("Journal")
+                dnevnik.Tables.Add(t)
+                Return New Dictionary(Of String, Object) From {{"", dnevnik}, {"sMessage", ""}}
             End If
             If op.Name.StartsWith("Vitrine_") Then
                 Dim vitrine = Kept(firma, "CRMVitrine", True)

@@ -195,6 +195,34 @@ Public Class JobsAlati2Tests
         End Using
     End Sub
 
+    ' The CRM journal of a kind of documents (ALCRMMenu -> ALCRMZurnal -> CRMVrstaDokumentaForm): with no kind chosen
+    ' nothing is asked; the wholesale invoices list the two lines of K1's invoice (number, article, quantity, price,
+    ' partner's name); the wholesale pro-formas none.
+    <Fact>
+    Public Sub CrmJournalOfADocumentKindListsTheInvoicesLines()
+        JobsAlatiTests.Sifre()
+        Dim staro = GL_PRO
+        GL_PRO = 1
+        Try
+            Using f As New MainForm
+                Dim h = f.Handle
+                JobsAlatiTests.Faktura(f)
+                Dim z = JobsAlatiTests.Pokreni(Of CRMVrstaDokumentaForm)(f, f.rpALATI, f.ALCRMZurnal)
+                Klik(z.btnOsvjezi)
+                Assert.Equal(0, z.GView.RowCount)
+                z.cboVrstaDokumenta.EditValue = CShort(VrsteDokumenata.VeleprodajneFakture)
+                Klik(z.btnOsvjezi)
+                Assert.Equal({"000001|A1|Mlijeko|2|10|Kupac d.o.o.", "000001|A2|Hljeb|3|5|Kupac d.o.o."}, Enumerable.Range(0, z.GView.RowCount).Select(Function(i) z.GView.GetRowCellValue(i, z.colDOK) & "|" & z.GView.GetRowCellValue(i, z.colSifra) & "|" & z.GView.GetRowCellValue(i, z.colNaziv) & "|" & CDec(z.GView.GetRowCellValue(i, z.colIzlaz)) & "|" & CDec(z.GView.GetRowCellValue(i, z.colVPC)) & "|" & z.GView.GetRowCellValue(i, z.colPartner)).OrderBy(Function(x) x).ToArray())
+                z.cboVrstaDokumenta.EditValue = CShort(VrsteDokumenata.VeleprodajniPredracuni)
+                Klik(z.btnOsvjezi)
+                Assert.Equal(0, z.GView.RowCount)
+                Klik(z.btnIzlaz)
+            End Using
+        Finally
+            GL_PRO = staro
+        End Try
+    End Sub
+
     ' The policies' editor (SIFPoslovnePolitike -> PolitikeForm(0)): a policy without a name is refused; two customers'
     ' policies (5 % wholesale, 10 % retail) are saved; the reopened screen lists both with their discounts, the suppliers'
     ' policies (SIFPoslovnePolitikeDOB) none.

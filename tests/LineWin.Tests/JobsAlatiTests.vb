@@ -409,6 +409,34 @@ Public Class JobsAlatiTests
         End Using
     End Sub
 
+    ''' <summary>A wholesale invoice of K1 with two lines (A1 2 @ 10, A2 3 @ 5), entered on its own screen as the VP page's test does.</summary>
+    Friend Shared Sub Faktura(ByVal f As MainForm)
+        Dim fak = Otvori(Of FaktureForm)(f, f.rpVP, f.btnVPFakture)
+        Dim hf = fak.Handle
+        Ucitaj(fak)
+        Assert.True(SacekajDok(Function() fak.GCZag.DataSource IsNot Nothing))
+        Klik(fak.btnNovoZaglavlje)
+        ZatvoriPoruke(Sub() Unesi(fak.txtKupac, "K1"))
+        Unesi(fak.txtKontoPar, "2110")
+        Unesi(fak.txtObrJed, "1")
+        Klik(fak.btnSnimiZag)
+        Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID)) > 0))
+        Klik(fak.btnNovaStavka)
+        For Each st In {({"A1", 2D, 10D}), ({"A2", 3D, 5D})}
+            Assert.True(Unesi(fak.txtSifra, CStr(st(0))))
+            Assert.True(SacekajDok(Function() IsNumeric(fak.lblSkladRaspolozivo.Text)))
+            fak.ceKolicina.EditValue = st(1)
+            Unesi(fak.ceKolicina, CStr(st(1)))
+            fak.ceVPC.EditValue = st(2)
+            Unesi(fak.ceVPC, CStr(st(2)))
+            Odgovori(Sub() Klik(fak.btnSnimiSta))
+        Next
+        Assert.True(SacekajDok(Function() fak.GVSta.RowCount = 2 AndAlso Enumerable.Range(0, 2).All(Function(i) CInt(fak.GVSta.GetRowCellValue(i, fak.colRMS_ID)) > 0)))
+        Klik(fak.btnOtkaziSta)
+        Sacekaj(10)
+        ZatvoriPoruke(Sub() fak.Close())
+    End Sub
+
     ' The FEFO book (btnALKnjigaRokova -> KnjigaRokovaForm): a wholesale invoice of two lines, entered on its own screen as
     ' the VP page's test does, is listed for its warehouse and month with its lines; the first line gets an expiry date
     ' (KnjigaRokovaSingle), which the reopened book reads back.
@@ -420,30 +448,7 @@ Public Class JobsAlatiTests
         Try
             Using f As New MainForm
                 Dim h = f.Handle
-                Dim fak = Otvori(Of FaktureForm)(f, f.rpVP, f.btnVPFakture)
-                Dim hf = fak.Handle
-                Ucitaj(fak)
-                Assert.True(SacekajDok(Function() fak.GCZag.DataSource IsNot Nothing))
-                Klik(fak.btnNovoZaglavlje)
-                ZatvoriPoruke(Sub() Unesi(fak.txtKupac, "K1"))
-                Unesi(fak.txtKontoPar, "2110")
-                Unesi(fak.txtObrJed, "1")
-                Klik(fak.btnSnimiZag)
-                Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID)) > 0))
-                Klik(fak.btnNovaStavka)
-                For Each st In {({"A1", 2D, 10D}), ({"A2", 3D, 5D})}
-                    Assert.True(Unesi(fak.txtSifra, CStr(st(0))))
-                    Assert.True(SacekajDok(Function() IsNumeric(fak.lblSkladRaspolozivo.Text)))
-                    fak.ceKolicina.EditValue = st(1)
-                    Unesi(fak.ceKolicina, CStr(st(1)))
-                    fak.ceVPC.EditValue = st(2)
-                    Unesi(fak.ceVPC, CStr(st(2)))
-                    Odgovori(Sub() Klik(fak.btnSnimiSta))
-                Next
-                Assert.True(SacekajDok(Function() fak.GVSta.RowCount = 2 AndAlso Enumerable.Range(0, 2).All(Function(i) CInt(fak.GVSta.GetRowCellValue(i, fak.colRMS_ID)) > 0)))
-                Klik(fak.btnOtkaziSta)
-                Sacekaj(10)
-                ZatvoriPoruke(Sub() fak.Close())
+                Faktura(f)
                 Dim k = Pokreni(Of KnjigaRokovaForm)(f, f.rpALATI, f.btnALKnjigaRokova)
                 Assert.Equal(1, k.GVFAZ.RowCount)
                 Assert.Equal("000001", k.GVFAZ.GetRowCellValue(0, k.colFAZDOK))
