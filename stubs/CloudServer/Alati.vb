@@ -204,7 +204,7 @@ Partial Public Class Store
         End SyncLock
     End Function
 
-    Private Shared ReadOnly CrmOperacije As String() = {"CRM_VrstaDokumenta_Journal", "ListaSvihRuta", "Ruta_Snimi", "Ruta_Brisi", "Vauceri_PopulateGridZag", "Vauceri_LoadZaglavlje", "Vitrine_PopulateGrid", "Vitrine_Snimi", "Vitrine_Brisi"}
+    Private Shared ReadOnly CrmOperacije As String() = {"UT_Snimi", "UT_Brisi", "UT_PopulateGrid", "UT_LoadFields", "CRM_VrstaDokumenta_Journal", "ListaSvihRuta", "Ruta_Snimi", "Ruta_Brisi", "Vauceri_PopulateGridZag", "Vauceri_LoadZaglavlje", "Vitrine_PopulateGrid", "Vitrine_Snimi", "Vitrine_Brisi"}
 
     ''' <summary>
     ''' The CRM routes (CloudRMServisi8) and the vouchers' headers with their issuer's name. A route (Ruta_Snimi) is a
@@ -215,7 +215,8 @@ Partial Public Class Store
     ''' _LoadZaglavlje) are the kept headers with their issuer's (VZ_IZDAVACID) name as Partner. The CRM showcases
     ''' (CloudRM6 Vitrine_Snimi: ID -1 a new one, else that one's values) are listed (Vitrine_PopulateGrid) with the card of
     ''' the partner they stand at (VIT_Smjestaj): its name P_NAZIV and contact columns. The CRM journal of a kind of
-    ''' documents (CloudArtikli CRM_VrstaDokumenta_Journal) lists the kept goods documents' lines of that kind.
+    ''' documents (CloudArtikli CRM_VrstaDokumenta_Journal) lists the kept goods documents' lines of that kind. The
+    ''' contract templates (CloudAlati UT_...) are kept with their text's bytes.
     ''' </summary>
     Private Function Crm(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
         Dim vrijednost = Function(k As String) As Object
@@ -237,6 +238,46 @@ Partial Public Class Store
                 Next
                 pogled.Tables.Add(t)
                 Return Procitano(op, ulaz, pogled)
+            End If
+            If op.Name.StartsWith("UT_") Then
+                ' The contract templates (UT_Snimi: a new one, or the one of ZagID, with its kind, name, restricted flag and
+                ' the text's bytes), listed with an empty TIPNAZIV the list fills in (UT_PopulateGrid), one read back with its
+                ' text (UT_LoadFields: UT_TEMPLATE), one deleted (UT_Brisi).
+                Dim predlosci = Kept(firma, "UgovoriTemplate", True)
+                If predlosci.Tables.Count = 0 Then
+                    Dim t = predlosci.Tables.Add("tblUgovoriTemplate")
+                    t.Columns.Add("UT_ID", GetType(Integer)) : t.Columns.Add("UT_TIP", GetType(Short)) : t.Columns.Add("UT_NAZIV") : t.Columns.Add("UT_SECURE", GetType(Integer))
+                    t.Columns.Add("UT_TEMPLATE", GetType(Byte())) : t.Columns.Add("UT_DATUM_VRIJEME", GetType(Date))
+                End If
+                Dim ut = predlosci.Tables(0)
+                Select Case op.Name
+                    Case "UT_Snimi"
+                        Dim id = CInt(vrijednost("ZagID"))
+                        Dim red = If(CBool(vrijednost("isNew")), Nothing, ut.Select("UT_ID = " & id).FirstOrDefault())
+                        If red Is Nothing Then
+                            id = If(ut.Rows.Count = 0, 1, ut.Rows.Cast(Of DataRow)().Max(Function(r) CInt(r("UT_ID"))) + 1)
+                            red = ut.Rows.Add(id)
+                        End If
+                        red("UT_TIP") = CShort(vrijednost("Tip")) : red("UT_NAZIV") = vrijednost("Naziv") : red("UT_SECURE") = vrijednost("Secure")
+                        red("UT_TEMPLATE") = vrijednost("Bajtovi") : red("UT_DATUM_VRIJEME") = Now
+                        Return New Dictionary(Of String, Object) From {{"", id}, {"sMessage", ""}}
+                    Case "UT_Brisi"
+                        For Each r In ut.Select("UT_ID = " & CInt(vrijednost("ZagID")))
+                            ut.Rows.Remove(r)
+                        Next
+                        Return New Dictionary(Of String, Object) From {{"", ""}}
+                    Case "UT_PopulateGrid", "UT_LoadFields"
+                        Dim popis As New DataSet("UgovoriTemplate")
+                        Dim t = ut.Clone()
+                        For Each r As DataRow In ut.Rows
+                            If op.Name = "UT_LoadFields" AndAlso CInt(r("UT_ID")) <> CInt(vrijednost("ZagID")) Then Continue For
+                            t.ImportRow(r)
+                        Next
+                        If op.Name = "UT_PopulateGrid" Then t.Columns.Remove("UT_TEMPLATE") : t.Columns.Add("TIPNAZIV")
+                        popis.Tables.Add(t)
+                        Return New Dictionary(Of String, Object) From {{"", popis}}
+                End Select
+                Return Nothing
             End If
             If op.Name = "CRM_VrstaDokumenta_Journal" Then
                 ' The journal of a kind of documents (VD: the headers' RMZ_VD): each line of the kept goods

@@ -223,6 +223,48 @@ Public Class JobsAlati2Tests
         End Try
     End Sub
 
+    ' The contract templates (ALUgovoriTemplate -> UgovoriTemplateForm; Novi/Izmjeni -> UgovoriTemplateSingle): a template
+    ' without its text is refused; an employment contract (kind 0) and a restricted annex (kind 1) are saved and listed
+    ' with their kind's name; the annex opens again with its kind, flag and text; the employment contract is deleted (yes)
+    ' and the reopened list holds the annex alone.
+    <Fact>
+    Public Sub ContractTemplatesSaveTwoKindsOpenOneAgainAndWarnOfAMissingText()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim u = JobsAlatiTests.Pokreni(Of UgovoriTemplateForm)(f, f.rpALATI, f.ALUgovoriTemplate)
+            Assert.Equal(0, u.GView.RowCount)
+            Dim urednik = Function() Application.OpenForms.OfType(Of UgovoriTemplateSingle)().Single()
+            For Each predlozak In {({"0", "Ugovor o radu", "Ugovor o radu broj "}), ({"1", "Aneks ugovora", "Aneks broj "})}
+                Klik(u.btnNovi)
+                Dim s = urednik()
+                s.cboTip.EditValue = CShort(predlozak(0))
+                s.txtNaziv.Text = predlozak(1)
+                s.ceSecure.Checked = (predlozak(0) = "1")
+                If predlozak(0) = "0" Then Assert.Equal(1, ZatvoriPoruke(Sub() Klik(s.btnSnimi)))
+                s.REC.Text = predlozak(2) & "1"
+                Dim poruke = JobsAlatiTests.TekstoviPoruka(Sub() Klik(s.btnSnimi))
+                Assert.True(poruke.Count = 0, String.Join(Environment.NewLine, poruke))
+                Assert.True(SacekajDok(Function() Not Application.OpenForms.OfType(Of UgovoriTemplateSingle)().Any()))
+            Next
+            Assert.Equal({"Aneks ugovora|" & GetUgovorTemplateTipNaziv(1S), "Ugovor o radu|" & GetUgovorTemplateTipNaziv(0S)}, Enumerable.Range(0, u.GView.RowCount).Select(Function(i) u.GView.GetRowCellValue(i, u.colUT_NAZIV) & "|" & u.GView.GetRowCellValue(i, u.colTIPNAZIV)).OrderBy(Function(x) x).ToArray())
+            u.GView.FocusedRowHandle = u.GView.LocateByValue(0, u.colUT_NAZIV, "Aneks ugovora")
+            Klik(u.btnIzmjeni)
+            Dim a = urednik()
+            Assert.Equal("Aneks ugovora", a.txtNaziv.Text)
+            Assert.Equal(1, CInt(a.cboTip.EditValue))
+            Assert.True(a.ceSecure.Checked)
+            Assert.Contains("Aneks broj 1", a.REC.Text)
+            a.Close()
+            u.GView.FocusedRowHandle = u.GView.LocateByValue(0, u.colUT_NAZIV, "Ugovor o radu")
+            Assert.Equal(1, JobsAlatiTests.Odgovori(Sub() Klik(u.btnBrisi)).Count)
+            Klik(u.btnIzlaz)
+            u = JobsAlatiTests.Pokreni(Of UgovoriTemplateForm)(f, f.rpALATI, f.ALUgovoriTemplate)
+            Assert.Equal(1, u.GView.RowCount)
+            Assert.Equal("Aneks ugovora", u.GView.GetRowCellValue(0, u.colUT_NAZIV))
+            Klik(u.btnIzlaz)
+        End Using
+    End Sub
+
     ' The policies' editor (SIFPoslovnePolitike -> PolitikeForm(0)): a policy without a name is refused; two customers'
     ' policies (5 % wholesale, 10 % retail) are saved; the reopened screen lists both with their discounts, the suppliers'
     ' policies (SIFPoslovnePolitikeDOB) none.
