@@ -83,6 +83,16 @@ Partial Public Class UgovoriTenderiForm
             .Item("UGS_NAPOMENA") = txtNapomenaSta.Text
         End With
 
+        ' New rows get their temporary staid and are focused so SnimiStaEnd can find them by that
+        ' id. Edited rows are already in dtSta. A new row is added before the save starts: the
+        ' background thread reads it, and a row read while it is being added has no values.
+        If isNew Then
+            dtSta.Rows.Add(myRow)
+            GCSta.RefreshDataSource()
+            myFasRowIndex = GVSta.LocateByValue(0, colUGS_ID, staid)
+            GVSta.FocusedRowHandle = myFasRowIndex
+        End If
+
         mySnimiAsync = New classServisiRMSnimiAsync(Me, 1, Me.Name)
         ' The row is handed to a background thread and the method returns at once. The result
         ' arrives later in SnimiStaEnd, so True here only means the save was started, not that it
@@ -91,15 +101,6 @@ Partial Public Class UgovoriTenderiForm
         SnimiStaThread.Name = "Tenderi_SnimiSta"
         SnimiStaThread.IsBackground = True
         SnimiStaThread.Start()
-
-        ' New rows get their temporary staid and are focused so SnimiStaEnd can find them by that
-        ' id. Edited rows are already in dtSta.
-        If isNew Then
-            dtSta.Rows.Add(myRow)
-            GCSta.RefreshDataSource()
-            myFasRowIndex = GVSta.LocateByValue(0, colUGS_ID, staid)
-            GVSta.FocusedRowHandle = myFasRowIndex
-        End If
 
         Return uspjesno
     End Function
