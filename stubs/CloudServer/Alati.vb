@@ -8,6 +8,7 @@
 ' PopulateGridNormativiZag) of the kind sent. The document manager's list of the uploaded documents (CloudDocumentManager
 ' ListByIndexTable, _ByFolder), their descriptions (UpdateOpis) and deletes. The FEFO book (CloudAlati ROK_PopulateFAZ,
 ' ROK_PopulateSTA, ROK_Update): the kept goods documents of a warehouse and month, their lines and expiry dates.
+' The CRM routes, showcases and journal of a kind of documents, the vouchers' issuer's name and the contract templates (Crm).
 Partial Public Class Store
 
     Private Shared ReadOnly Sabloni As String() = {"LoadJobByID", "SaveJob", "ROK_PopulateFAZ", "ROK_PopulateSTA", "ROK_Update", "UploadDocument", "ListByIndexTable", "ListByIndexTableByFolder", "DeleteDocument", "UpdateOpis", "Ugovori_GetZagData", "PopulateGridNormativiZag", "PopulateGridSchZagByte", "PopulateGridSchSta", "FaktureSch_LoadZag", "FaktureSch_LoadSta", "FaktureSch_Grid", "DeleteSchZag", "DeleteSchSta"}
