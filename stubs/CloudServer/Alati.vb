@@ -8,12 +8,14 @@
 ' PopulateGridNormativiZag) of the kind sent. The document manager's list of the uploaded documents (CloudDocumentManager
 ' ListByIndexTable, _ByFolder), their descriptions (UpdateOpis) and deletes. The FEFO book (CloudAlati ROK_PopulateFAZ,
 ' ROK_PopulateSTA, ROK_Update): the kept goods documents of a warehouse and month, their lines and expiry dates.
+' The CRM routes, showcases and journal of a kind of documents, the vouchers' issuer's name and the contract templates (Crm).
 Partial Public Class Store
 
     Private Shared ReadOnly Sabloni As String() = {"LoadJobByID", "SaveJob", "ROK_PopulateFAZ", "ROK_PopulateSTA", "ROK_Update", "UploadDocument", "ListByIndexTable", "ListByIndexTableByFolder", "DeleteDocument", "UpdateOpis", "Ugovori_GetZagData", "PopulateGridNormativiZag", "PopulateGridSchZagByte", "PopulateGridSchSta", "FaktureSch_LoadZag", "FaktureSch_LoadSta", "FaktureSch_Grid", "DeleteSchZag", "DeleteSchSta"}
 
     ''' <summary>The answer of an automatic invoices' template operation, or Nothing for any other operation.</summary>
     Private Function Alati(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        If CrmOperacije.Contains(op.Name) Then Return Crm(op, firma, ulaz)
         If Not (op.Contract = "ICloudRMSCH" AndAlso (op.Name = "SaveZag" OrElse op.Name = "SaveSta")) AndAlso Not Sabloni.Contains(op.Name) Then Return Nothing
         Dim vrijednost = Function(k As String) As Object
                              Dim v As Object = Nothing
@@ -200,6 +202,212 @@ Partial Public Class Store
                     Next
             End Select
             Return Procitano(op, ulaz, pogled)
+        End SyncLock
+    End Function
+
+    Private Shared ReadOnly CrmOperacije As String() = {"UT_Snimi", "UT_Brisi", "UT_PopulateGrid", "UT_LoadFields", "CRM_VrstaDokumenta_Journal", "ListaSvihRuta", "Ruta_Snimi", "Ruta_Brisi", "Vauceri_PopulateGridZag", "Vauceri_LoadZaglavlje", "Vitrine_PopulateGrid", "Vitrine_Snimi", "Vitrine_Brisi"}
+
+    ''' <summary>
+    ''' The CRM routes (CloudRMServisi8) and the vouchers' headers with their issuer's name. A route (Ruta_Snimi) is a
+    ''' representative (a unit of ObrJed: KomercijalistaID), a day and a week with its customers in their visit order (DS:
+    ''' PartnerID, OrderID); RutaID -1 is a new route, another id replaces that route's values and customers. ListaSvihRuta
+    ''' gives the routes (Zaglavlja, the representative's name KomercijalistIme) and their customers (Stavke, each with the
+    ''' partner's name and card values the route's grid shows). The vouchers' list and header (Vauceri_PopulateGridZag,
+    ''' _LoadZaglavlje) are the kept headers with their issuer's (VZ_IZDAVACID) name as Partner. The CRM showcases
+    ''' (CloudRM6 Vitrine_Snimi: ID -1 a new one, else that one's values) are listed (Vitrine_PopulateGrid) with the card of
+    ''' the partner they stand at (VIT_Smjestaj): its name P_NAZIV and contact columns. The CRM journal of a kind of
+    ''' documents (CloudArtikli CRM_VrstaDokumenta_Journal) lists the kept goods documents' lines of that kind. The
+    ''' contract templates (CloudAlati UT_...) are kept with their text's bytes.
+    ''' </summary>
+    Private Function Crm(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        Dim vrijednost = Function(k As String) As Object
+                             Dim v As Object = Nothing
+                             ulaz.TryGetValue(k, v)
+                             Return v
+                         End Function
+        SyncLock _lock
+            If op.Name.StartsWith("Vauceri_") Then
+                Dim vauceri = Kept(firma, "VauceriZag", False)
+                If vauceri Is Nothing OrElse vauceri.Tables.Count = 0 Then Return Nothing
+                Dim pogled As New DataSet("VauceriZag")
+                Dim t = vauceri.Tables(0).Clone()
+                If Not t.Columns.Contains("Partner") Then t.Columns.Add("Partner")
+                For Each r As DataRow In vauceri.Tables(0).Rows
+                    If op.Name = "Vauceri_LoadZaglavlje" AndAlso Convert.ToString(r(0)) <> Convert.ToString(vrijednost("ZagID")) Then Continue For
+                    t.ImportRow(r)
+                    t.Rows(t.Rows.Count - 1)("Partner") = NazivPartnera(firma, If(t.Columns.Contains("VZ_IZDAVACID"), r("VZ_IZDAVACID"), ""))
+                Next
+                pogled.Tables.Add(t)
+                Return Procitano(op, ulaz, pogled)
+            End If
+            If op.Name.StartsWith("UT_") Then
+                ' The contract templates (UT_Snimi: a new one, or the one of ZagID, with its kind, name, restricted flag and
+                ' the text's bytes), listed with an empty TIPNAZIV the list fills in (UT_PopulateGrid), one read back with its
+                ' text (UT_LoadFields: UT_TEMPLATE), one deleted (UT_Brisi).
+                Dim predlosci = Kept(firma, "UgovoriTemplate", True)
+                If predlosci.Tables.Count = 0 Then
+                    Dim t = predlosci.Tables.Add("tblUgovoriTemplate")
+                    t.Columns.Add("UT_ID", GetType(Integer)) : t.Columns.Add("UT_TIP", GetType(Short)) : t.Columns.Add("UT_NAZIV") : t.Columns.Add("UT_SECURE", GetType(Integer))
+                    t.Columns.Add("UT_TEMPLATE", GetType(Byte())) : t.Columns.Add("UT_DATUM_VRIJEME", GetType(Date))
+                End If
+                Dim ut = predlosci.Tables(0)
+                Select Case op.Name
+                    Case "UT_Snimi"
+                        Dim id = CInt(vrijednost("ZagID"))
+                        Dim red = If(CBool(vrijednost("isNew")), Nothing, ut.Select("UT_ID = " & id).FirstOrDefault())
+                        If red Is Nothing Then
+                            id = If(ut.Rows.Count = 0, 1, ut.Rows.Cast(Of DataRow)().Max(Function(r) CInt(r("UT_ID"))) + 1)
+                            red = ut.Rows.Add(id)
+                        End If
+                        red("UT_TIP") = CShort(vrijednost("Tip")) : red("UT_NAZIV") = vrijednost("Naziv") : red("UT_SECURE") = vrijednost("Secure")
+                        red("UT_TEMPLATE") = vrijednost("Bajtovi") : red("UT_DATUM_VRIJEME") = Now
+                        Return New Dictionary(Of String, Object) From {{"", id}, {"sMessage", ""}}
+                    Case "UT_Brisi"
+                        For Each r In ut.Select("UT_ID = " & CInt(vrijednost("ZagID")))
+                            ut.Rows.Remove(r)
+                        Next
+                        Return New Dictionary(Of String, Object) From {{"", ""}}
+                    Case "UT_PopulateGrid", "UT_LoadFields"
+                        Dim popis As New DataSet("UgovoriTemplate")
+                        Dim t = ut.Clone()
+                        For Each r As DataRow In ut.Rows
+                            If op.Name = "UT_LoadFields" AndAlso CInt(r("UT_ID")) <> CInt(vrijednost("ZagID")) Then Continue For
+                            t.ImportRow(r)
+                        Next
+                        If op.Name = "UT_PopulateGrid" Then t.Columns.Remove("UT_TEMPLATE") : t.Columns.Add("TIPNAZIV")
+                        popis.Tables.Add(t)
+                        Return New Dictionary(Of String, Object) From {{"", popis}}
+                End Select
+                Return Nothing
+            End If
+            If op.Name = "CRM_VrstaDokumenta_Journal" Then
+                ' The journal of a kind of documents (VD: the headers' RMZ_VD): each line of the kept goods
+                ' documents of that kind with its document's number, date, warehouse and partner's name, the article's name
+                ' and barcode (of the kept barcodes, if any), quantities and prices.
+                Dim robno = Kept(firma, "Robno", True)
+                Dim robnaZaglavlja = RobnaTabela(robno, "tblRMZag")
+                Dim t As New DataTable("Journal")
+                For Each k In {"DOK", "DATUM", "BARKOD", "SIFRA", "NAZIV", "ULAZ", "IZLAZ", "VPC", "NC", "MPC", "SKLADISTE", "PARTNER"}
+                    t.Columns.Add(k, If(k = "DATUM", GetType(Date), If({"ULAZ", "IZLAZ", "VPC", "NC", "MPC"}.Contains(k), GetType(Decimal), GetType(String))))
+                Next
+                Dim artikli = Kept(firma, "Artikli", False)
+                Dim barkodovi = Kept(firma, "Barkodovi", False)
+                Dim broj = Function(r As DataRow, k As String) If(r.Table.Columns.Contains(k) AndAlso Not IsDBNull(r(k)), CDec(r(k)), 0D)
+                For Each z As DataRow In robnaZaglavlja.Rows
+                    If Convert.ToString(z("RMZ_VD")) <> Convert.ToString(vrijednost("VD")) Then Continue For
+                    For Each s In RobnaTabela(robno, "tblRMSta").Select("RMZ_ID = " & CInt(z("RMZ_ID")))
+                        Dim sifra = Convert.ToString(s("RMS_SIFRA"))
+                        Dim a = If(artikli Is Nothing OrElse artikli.Tables.Count = 0, Nothing, artikli.Tables(0).Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("ART_SIFRA")) = sifra))
+                        Dim b = If(barkodovi Is Nothing OrElse barkodovi.Tables.Count = 0 OrElse Not barkodovi.Tables(0).Columns.Contains("ART_BARKOD"), Nothing, barkodovi.Tables(0).Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("ART_SIFRA")) = sifra))
+                        t.Rows.Add(z("RMZ_DOK"), z("RMZ_DATDOK"), If(b Is Nothing, "", b("ART_BARKOD")), sifra, If(a Is Nothing, "", a("ART_NAZIV")), broj(s, "RMS_ULAZ"), broj(s, "RMS_IZLAZ"), broj(s, "RMS_VPC"), broj(s, "RMS_NC"), broj(s, "RMS_MPC"), z("RMZ_SKLADISTE"), NazivPartnera(firma, z("RMZ_PARTNER")))
+                    Next
+                Next
+                Dim dnevnik As New DataSet("Journal")
+                dnevnik.Tables.Add(t)
+                Return New Dictionary(Of String, Object) From {{"", dnevnik}, {"sMessage", ""}}
+            End If
+            If op.Name.StartsWith("Vitrine_") Then
+                Dim vitrine = Kept(firma, "CRMVitrine", True)
+                If vitrine.Tables.Count = 0 Then
+                    Dim t = vitrine.Tables.Add("tblVitrine")
+                    t.Columns.Add("VIT_ID", GetType(Integer))
+                    For Each k In {"VIT_SerBr", "VIT_Vrsta", "VIT_Tip", "VIT_Status", "VIT_Smjestaj", "VIT_Napomena"}
+                        t.Columns.Add(k)
+                    Next
+                End If
+                Dim v = vitrine.Tables(0)
+                Select Case op.Name
+                    Case "Vitrine_Snimi"
+                        Dim id = CInt(vrijednost("ID"))
+                        Dim red = If(id > 0, v.Select("VIT_ID = " & id).FirstOrDefault(), Nothing)
+                        If red Is Nothing Then
+                            id = If(v.Rows.Count = 0, 1, v.Rows.Cast(Of DataRow)().Max(Function(r) CInt(r("VIT_ID"))) + 1)
+                            red = v.Rows.Add(id)
+                        End If
+                        For Each k In {"SerBr", "Vrsta", "Tip", "Status", "Smjestaj", "Napomena"}
+                            red("VIT_" & k) = vrijednost(k)
+                        Next
+                        Return New Dictionary(Of String, Object) From {{"", id}, {"sMsg", ""}}
+                    Case "Vitrine_Brisi"
+                        For Each r In v.Select("VIT_ID = " & CInt(vrijednost("ID")))
+                            v.Rows.Remove(r)
+                        Next
+                        Return New Dictionary(Of String, Object) From {{"", ""}}
+                End Select
+                Dim popis As New DataSet("Vitrine")
+                Dim t2 = v.Copy()
+                Dim karta = {"P_NAZIV", "P_KONTAKTOSOBA", "P_TEL", "P_MOB", "P_EMAIL", "P_DIREKTOR", "P_NAPOMENA", "P_UPOZORENJE", "P_TIPPARTNERA"}
+                For Each k In karta
+                    t2.Columns.Add(k)
+                Next
+                Dim svi = Kept(firma, "Partneri", False)
+                For Each r As DataRow In t2.Rows
+                    Dim p = If(svi Is Nothing OrElse svi.Tables.Count = 0, Nothing, svi.Tables(0).Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("P_SIFRA")) = Convert.ToString(r("VIT_Smjestaj"))))
+                    For Each k In karta.Where(Function(x) p IsNot Nothing AndAlso p.Table.Columns.Contains(x))
+                        r(k) = p(k)
+                    Next
+                Next
+                popis.Tables.Add(t2)
+                Return New Dictionary(Of String, Object) From {{"", popis}, {"sMsg", ""}}
+            End If
+            Dim ds = Kept(firma, "CRMRute", True)
+            If ds.Tables.Count = 0 Then
+                Dim z = ds.Tables.Add("Zaglavlja")
+                z.Columns.Add("RutaID", GetType(Integer)) : z.Columns.Add("KomercijalistaID") : z.Columns.Add("Dan", GetType(Short)) : z.Columns.Add("Sedmica", GetType(Short))
+                Dim s = ds.Tables.Add("Stavke")
+                s.Columns.Add("RS_ID", GetType(Integer)) : s.Columns.Add("RutaID", GetType(Integer)) : s.Columns.Add("PartnerID") : s.Columns.Add("OrderID", GetType(Integer))
+            End If
+            Dim zag = ds.Tables("Zaglavlja")
+            Dim sta = ds.Tables("Stavke")
+            Select Case op.Name
+                Case "Ruta_Snimi"
+                    Dim id = CInt(vrijednost("RutaID"))
+                    Dim red = If(id > 0, zag.Select("RutaID = " & id).FirstOrDefault(), Nothing)
+                    If red Is Nothing Then
+                        id = If(zag.Rows.Count = 0, 1, zag.Rows.Cast(Of DataRow)().Max(Function(r) CInt(r("RutaID"))) + 1)
+                        red = zag.Rows.Add(id)
+                    End If
+                    red("KomercijalistaID") = vrijednost("KomercijalistaID") : red("Dan") = vrijednost("Dan") : red("Sedmica") = vrijednost("Sedmica")
+                    For Each r In sta.Select("RutaID = " & id)
+                        sta.Rows.Remove(r)
+                    Next
+                    Dim kupci = TryCast(vrijednost("DS"), DataSet)
+                    If kupci IsNot Nothing AndAlso kupci.Tables.Count > 0 Then
+                        For Each r As DataRow In kupci.Tables(0).Rows
+                            sta.Rows.Add(If(sta.Rows.Count = 0, 1, sta.Rows.Cast(Of DataRow)().Max(Function(x) CInt(x("RS_ID"))) + 1), id, r("PartnerID"), If(IsDBNull(r("OrderID")), CObj(DBNull.Value), CInt(r("OrderID"))))
+                        Next
+                    End If
+                    Return New Dictionary(Of String, Object) From {{"", id}, {"sMsg", ""}}
+                Case "Ruta_Brisi"
+                    For Each r In zag.Select("RutaID = " & CInt(vrijednost("ID"))).Concat(sta.Select("RutaID = " & CInt(vrijednost("ID")))).ToList()
+                        r.Table.Rows.Remove(r)
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", ""}}
+            End Select
+            Dim lista As New DataSet("RuteDS")
+            Dim zaglavlja = zag.Copy()
+            zaglavlja.Columns.Add("KomercijalistIme")
+            Dim jedinice = Kept(firma, "ObrJed", False)
+            For Each r As DataRow In zaglavlja.Rows
+                Dim oj = If(jedinice Is Nothing OrElse jedinice.Tables.Count = 0, Nothing, jedinice.Tables(0).Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("OJ_ID")) = Convert.ToString(r("KomercijalistaID"))))
+                r("KomercijalistIme") = If(oj Is Nothing, "", Convert.ToString(oj("OJ_NAZIV")))
+            Next
+            Dim stavke = sta.Copy()
+            Dim kartica = {"P_TIPPARTNERA", "P_CENTRALAKUPCA", "P_RANG", "P_LATITUDE", "P_LONGITUDE", "P_POVRSINA"}
+            stavke.Columns.Add("PartnerNaziv")
+            For Each k In kartica
+                stavke.Columns.Add(k)
+            Next
+            Dim partneri = Kept(firma, "Partneri", False)
+            For Each r As DataRow In stavke.Rows
+                r("PartnerNaziv") = NazivPartnera(firma, r("PartnerID"))
+                Dim p = If(partneri Is Nothing OrElse partneri.Tables.Count = 0, Nothing, partneri.Tables(0).Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("P_SIFRA")) = Convert.ToString(r("PartnerID"))))
+                For Each k In kartica.Where(Function(x) p IsNot Nothing AndAlso p.Table.Columns.Contains(x))
+                    r(k) = p(k)
+                Next
+            Next
+            lista.Tables.Add(zaglavlja) : lista.Tables.Add(stavke)
+            Return New Dictionary(Of String, Object) From {{"", lista}}
         End SyncLock
     End Function
 
