@@ -494,18 +494,19 @@ Partial Public Class NormativiForm
         obj.Item("ART_GRUPA") = myArtikalStruktura.GrupaID
         obj.Item("AGP_NAZIV") = myArtikalStruktura.GrupaNaziv
 
-        Dim operativniWinServis As classServisiRMSnimiAsync = New classServisiRMSnimiAsync(Me, 1, Me.Name)
-
-        SnimiStaThread = New Thread(Sub() operativniWinServis.SnimiNormSta(obj))
-        SnimiStaThread.Name = "SnimiNormSta"
-        SnimiStaThread.IsBackground = True
-        SnimiStaThread.Start()
+        ' A new row is added before the save starts: the background thread reads it.
         If isNew Then
             dtSta.Rows.Add(obj)
             GCSta.RefreshDataSource()
             myFasRowIndex = GVSta.LocateByValue(0, colNOS_ID, staid)
             GVSta.FocusedRowHandle = myFasRowIndex
         End If
+        Dim operativniWinServis As classServisiRMSnimiAsync = New classServisiRMSnimiAsync(Me, 1, Me.Name)
+
+        SnimiStaThread = New Thread(Sub() operativniWinServis.SnimiNormSta(obj))
+        SnimiStaThread.Name = "SnimiNormSta"
+        SnimiStaThread.IsBackground = True
+        SnimiStaThread.Start()
 
         SnimiStavku = temp
     End Function
