@@ -5,12 +5,13 @@
 ' previous periodic inventory's counted quantity, else the stock before the year), the calculations' inputs, the
 ' invoices' outputs, the other documents' inputs and outputs after it up to the inventory's day, the book stock from
 ' them, the counted quantity, the retail price of the warehouse's price list and the counted value); the save of the
-' counted quantities (InventuraPeriodicna_SnimiSve) keeps them on the lines.
+' counted quantities (InventuraPeriodicna_SnimiSve) keeps them on the lines. The deletes remove an inventory (of its number,
+' day and warehouse: InventuraPeriodicna_BrisiZag) with its lines, or one line of its id (InventuraPeriodicna_BrisiSta).
 Partial Public Class Store
 
     ''' <summary>The answer of a periodic-inventory operation, or Nothing for any other operation.</summary>
     Private Function Inventure(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
-        If Not {"PopulateGridInvPeriodicneZag", "PopulateGridInvPeriodicneSta", "PopulateCBOGodinaInvPeriodicne", "InventuraPeriodicna_SnimiSve"}.Contains(op.Name) Then Return Nothing
+        If Not {"PopulateGridInvPeriodicneZag", "PopulateGridInvPeriodicneSta", "PopulateCBOGodinaInvPeriodicne", "InventuraPeriodicna_SnimiSve", "InventuraPeriodicna_BrisiZag", "InventuraPeriodicna_BrisiSta"}.Contains(op.Name) Then Return Nothing
         SyncLock _lock
             Dim robno = Kept(firma, "Robno", True)
             Dim zag = RobnaTabela(robno, "tblRMZag")
@@ -26,6 +27,21 @@ Partial Public Class Store
                     For Each r As DataRow In CType(ulaz("DS"), DataSet).Tables(0).Rows
                         Dim s = sta.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x(0)) = Convert.ToString(r("INV_ID")))
                         If s IsNot Nothing Then s("INV_STANJE") = If(IsDBNull(r("INV_STANJE")), 0D, Convert.ToDecimal(r("INV_STANJE")))
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", ""}}
+                Case "InventuraPeriodicna_BrisiZag"
+                    For Each z In periodicne.Where(Function(x) Convert.ToString(x("RMZ_DOK")) = Convert.ToString(ulaz("Dok")) AndAlso datum(x) = CDate(ulaz("DatDok")).Date AndAlso
+                                                       Convert.ToString(x("RMZ_SKLADISTE")) = Convert.ToString(ulaz("Skladiste")))
+                        For Each s In sta.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("RMZ_ID")) = Convert.ToString(z("RMZ_ID"))).ToList()
+                            sta.Rows.Remove(s)
+                        Next
+                        zag.Rows.Remove(z)
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", ""}}
+                Case "InventuraPeriodicna_BrisiSta"
+                    Dim ids = periodicne.Select(Function(z) Convert.ToString(z("RMZ_ID"))).ToList()
+                    For Each s In sta.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x(0)) = Convert.ToString(ulaz("ID")) AndAlso ids.Contains(Convert.ToString(x("RMZ_ID")))).ToList()
+                        sta.Rows.Remove(s)
                     Next
                     Return New Dictionary(Of String, Object) From {{"", ""}}
                 Case "PopulateCBOGodinaInvPeriodicne"

@@ -31,7 +31,7 @@ Public Class JobsInventureTests
     ' What the documents start from and the program gives no screen to enter here: a wholesale warehouse (1) and the
     ' retail store (2) with the user's right on them, a supplier and its account, the input VAT account, a tariff, a unit,
     ' an article group, two articles and their prices in each warehouse; the server's seed (rows only).
-    Private Shared Function Podaci() As String
+    Friend Shared Function Podaci() As String
         Dim folder = Path.Combine(Path.GetTempPath(), "JobsInventure_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         Dim pisi = Sub(porodica As String, tabela As String, kolone As String(), redovi As Object()())
@@ -63,7 +63,7 @@ Public Class JobsInventureTests
         Return folder
     End Function
 
-    Private Shared Sub Ucitaj()
+    Friend Shared Sub Ucitaj()
         classSklad.QueueSklad(1)
         classSklad.QueueSkladUserRights(1)
         classPartneri.QueuePartneri(1)
@@ -82,7 +82,7 @@ Public Class JobsInventureTests
     End Sub
 
     ' The screen's Load as Windows Forms raises it when the (here hidden) main window shows its MDI child.
-    Private Shared Sub Ucitana(ByVal forma As Form)
+    Friend Shared Sub Ucitana(ByVal forma As Form)
         GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(forma, New Object() {EventArgs.Empty})
         Sacekaj(5)
     End Sub
@@ -98,7 +98,7 @@ Public Class JobsInventureTests
     End Function
 
     ' The retail calculation of store 2 made through its screen: A1 10 and A2 20 from the supplier D1.
-    Private Shared Sub Kalkulacija(ByVal f As MainForm)
+    Friend Shared Sub Kalkulacija(ByVal f As MainForm)
         Dim k = Otvori(Of KalkulacijeForm)(f, f.rpMP, f.btnMPKalkulacije)
         Ucitana(k)
         Assert.True(SacekajDok(Function() k.GCZag.DataSource IsNot Nothing))
@@ -132,7 +132,7 @@ Public Class JobsInventureTests
 
     ' The new header's dialog (modal): first "Upisane sifre" with no code (the mistake: one warning), then "Sve sifre";
     ' gives the warnings shown.
-    Private Shared Function NovaInventura(ByVal otvori As Action) As Integer
+    Friend Shared Function NovaInventura(ByVal otvori As Action) As Integer
         Dim korak = 0, poruke = 0
         Using t As New Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()
@@ -167,7 +167,7 @@ Public Class JobsInventureTests
         Return poruke
     End Function
 
-    Private Shared Function Red(ByVal p As InventurePeriodicneForm, ByVal i As Integer) As String
+    Friend Shared Function Red(ByVal p As InventurePeriodicneForm, ByVal i As Integer) As String
         Return String.Join("|", {"INV_SIFRA", "INV_PRETHODNOSTANJE", "INV_ULAZ", "INV_IZLAZ", "INV_KNJIGSTANJE", "INV_STANJE", "INV_Razlike", "INV_RazlikeSaldo"}.Select(
                            Function(k) If(k = "INV_SIFRA", CStr(p.GVSta.GetRowCellValue(i, k)), CDec(p.GVSta.GetRowCellValue(i, k)).ToString("0.##"))))
     End Function

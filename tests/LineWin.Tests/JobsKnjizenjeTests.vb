@@ -113,9 +113,9 @@ Public Class JobsKnjizenjeTests
         Next
     End Function
 
-    ''' <summary>The wholesale invoices of the VP page (FaktureForm), with its Load raised and its list read.</summary>
-    Friend Shared Function Fakture(ByVal f As MainForm) As FaktureForm
-        Dim fak = Otvori(Of FaktureForm)(f, f.rpVP, f.btnVPFakture)
+    ''' <summary>The wholesale invoices of the VP page (FaktureForm; or those of another page's item), with its Load raised and its list read.</summary>
+    Friend Shared Function Fakture(ByVal f As MainForm, Optional ByVal strana As Object = Nothing, Optional ByVal komanda As Object = Nothing) As FaktureForm
+        Dim fak = Otvori(Of FaktureForm)(f, If(strana, f.rpVP), If(komanda, f.btnVPFakture))
         Dim h = fak.Handle
         GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(fak, New Object() {EventArgs.Empty})
         Sacekaj(5)
@@ -193,9 +193,9 @@ Public Class JobsKnjizenjeTests
         End Try
     End Function
 
-    ''' <summary>A wholesale invoice of K1 (A1 2 x 10, A2 3 x 5) saved on the VP page's invoices and posted from the list on order 10-2 (once warned without the number); the posted invoice leaves the list.</summary>
-    Friend Shared Sub ProknjizenaVPFaktura(ByVal f As MainForm)
-        Dim fak = Fakture(f)
+    ''' <summary>A wholesale invoice of K1 (A1 2 x 10, A2 3 x 5) saved on the VP page's invoices (or another page's) and posted from the list on order 10-2 (or the number given; once warned without the number); the posted invoice leaves the list.</summary>
+    Friend Shared Sub ProknjizenaVPFaktura(ByVal f As MainForm, Optional ByVal strana As Object = Nothing, Optional ByVal komanda As Object = Nothing, Optional ByVal nalog As String = "2")
+        Dim fak = Fakture(f, strana, komanda)
         Klik(fak.btnNovoZaglavlje)
         Odgovori(Sub()
                      Unesi(fak.txtKupac, "K1")
@@ -222,12 +222,12 @@ Public Class JobsKnjizenjeTests
         Sacekaj(10)
         ZatvoriPoruke(Sub() fak.Close())
 
-        fak = Fakture(f)
+        fak = Fakture(f, strana, komanda)
         Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso fak.GVSta.RowCount = 2 AndAlso fak.btnKnjizi.Enabled))
         Dim poruke = Proknjizi(Of KnjizenjeRobnoForm)(Sub() Klik(fak.btnKnjizi),
                                                      Sub(d)
                                                          d.lueVN.EditValue = "10"
-                                                         d.txtNalog.Text = "2"
+                                                         d.txtNalog.Text = nalog
                                                      End Sub, Function(d) d.btnKnjizi)
         Assert.Equal(1, poruke)
         Assert.Equal(0, fak.GVZag.RowCount)
