@@ -333,6 +333,78 @@ Partial Public Class FUFaktureForm
     End Sub
 #End Region
 
+#Region "Kopije"
+    ''' <summary>
+    ''' A copy of the focused invoice, or (jeLiStorno) its storno, as FaktureForm's KreirajKopijuDokumenta makes it: the
+    ''' header read back (LoadZaglavlje), dated today with the next free number and the same payment days, a storno as a
+    ''' complaint invoice whose RF is the original's BF ("1" when it has none); it is saved at once with the default
+    ''' payment methods (classRMSnimiZagAsync.SnimiZagSync) and the original's lines are copied to it on the service
+    ''' (classRMSnimiStaAsync.SnimiStaPrekoCopy, the storno's with the opposite sign); the new invoice is focused.
+    ''' </summary>
+    Private Sub KreirajKopijuDokumenta(ByVal jeLiStorno As Boolean)
+        If GVZag.FocusedRowHandle < 0 OrElse gOnlineOffLine = OnlineOffLine.OffLine Then Exit Sub
+        Dim Msg As String = String.Empty
+        LoadZaglavlje()
+        Dim pZagID As Integer = zagID
+        Dim dani As Long = DateDiff(DateInterval.Day, clZag.P04_RMZ_DATDOK, clZag.P17_RMZ_DPO)
+        isLoading = True
+        ComboVrstaFakture.SelectedIndex = If(jeLiStorno, VrsteFaktureIndex.ReklamiranaFaktura, VrsteFaktureIndex.NormalnaFaktura)
+        isLoading = False
+        With clZag
+            .P03_RMZ_DOK = .DajMiNoviBrojFakture(mySklad, Year(Now), myVrstaDokumenta, False, "")
+            .P04_RMZ_DATDOK = Today
+            .P17_RMZ_DPO = DateAdd(DateInterval.Day, dani, Today)
+            .P05_RMZ_VN = String.Empty
+            .P06_RMZ_NALOG = String.Empty
+            .P07_RMZ_DATNALOG = Nothing
+            .P10_RMZ_PodVD = If(myVrstaDokumenta = VrsteDokumenata.VeleprodajneFakture, ComboVrstaFakture.EditValue, 0)
+            .P11_RMZ_OTAC_ID = 0
+            .P27_RMZ_RF = If(Not jeLiStorno, String.Empty, If(String.IsNullOrWhiteSpace(.P26_RMZ_BF), "1", .P26_RMZ_BF))
+            .P26_RMZ_BF = String.Empty
+            .P37_RMZ_KNJIZENO = False
+            .P41_RMZ_USERID = New Guid(GetUser.UserID)
+        End With
+        zagID = NewInt()
+        Dim Snimi As New classRMSnimiZagAsync(True, clZag, "", "") With {.oldID = zagID, .iTip = 1,
+            .pomocniDT = classNaciniPlacanja.VratiDefaultNacinPlacanja(VrsteSkladista.VeleprodajnoSkladiste)}
+        zagID = Snimi.SnimiZagSync(Msg)
+        clZag.P01_RMZ_ID = zagID
+        If String.IsNullOrWhiteSpace(Msg) Then Msg = New classRMSnimiStaAsync().SnimiStaPrekoCopy(pZagID, zagID, If(jeLiStorno, -1D, 1D))
+        If Not String.IsNullOrWhiteSpace(Msg) Then
+            WarningMessage(Msg)
+            Exit Sub
+        End If
+        dtZag.Rows.Add(clZag.DodajDataRow(clZag, dtZag.NewRow))
+        GCZag.RefreshDataSource()
+        GVZag.FocusedRowHandle = GVZag.LocateByValue(0, colID, zagID)
+    End Sub
+
+    Private Sub btnKopiranjeDokumenta_ItemClick(sender As Object, e As EventArgs) Handles btnKopiranjeDokumenta.ItemClick, cm_kopiranje.Click
+        KreirajKopijuDokumenta(False)
+    End Sub
+
+    Private Sub btnServisiKreiranjeStornoFakture_ItemClick(sender As Object, e As EventArgs) Handles btnServisiKreiranjeStornoFakture.ItemClick, cm_KreirajStornoDok.Click
+        KreirajKopijuDokumenta(True)
+    End Sub
+
+    ''' <summary>The purchase prices of the focused invoice's lines taken from the price list on the service, then its lines again, as FaktureForm's service 9.</summary>
+    Private Sub cm_PreuzmiNC_Click(sender As Object, e As EventArgs) Handles cm_PreuzmiNC.Click
+        If GVZag.FocusedRowHandle < 0 Then Exit Sub
+        SetHourGlass(True)
+        Dim odgovor As String = classServisiRM.OsvjeziNCizCjenovnika(GVZag.GetFocusedRowCellValue(colID))
+        If Not String.IsNullOrEmpty(odgovor) Then WarningMessage(odgovor) Else PopulateGridStavke(GVZag.GetFocusedRowCellValue(colID))
+        SetHourGlass(False)
+    End Sub
+
+    ''' <summary>The serial numbers of the focused invoice (EvidencijaSerBrForm, the whole document), as FaktureForm's service 2 opens them (online only).</summary>
+    Private Sub cm_SerBr_Click(sender As Object, e As EventArgs) Handles cm_SerBr.Click
+        If gOnlineOffLine <> 1 OrElse GVZag.FocusedRowHandle < 0 Then Exit Sub
+        Dim EvSerBr As New EvidencijaSerBrForm With {.MdiParent = Me.MdiParent, .myTIP = 0, .myStaID = -1, .myZagID = GVZag.GetFocusedRowCellValue(colID),
+                                                     .myKonto = mySklad, .myDok = GVZag.GetFocusedRowCellValue(colDOK), .myDatDok = GVZag.GetFocusedRowCellValue(colDATDOK), .myVD = myVrstaDokumenta}
+        EvSerBr.Show()
+    End Sub
+#End Region
+
 #Region "Dokumenti"
     ' The icon (DOCFLAG) the header grid shows for an attached document of this extension; any other is 5.
     Private Shared ReadOnly DocFlagPoEkstenziji As New Dictionary(Of String, Short)(StringComparer.OrdinalIgnoreCase) From {

@@ -734,6 +734,21 @@ Partial Public Class FaktureForm
 
     Private Sub GVZagGVSta_MouseDown(sender As Object, e As MouseEventArgs) Handles GVZag.MouseDown, GVSta.MouseDown
         PokaziMenuKolona(CType(sender, DevExpress.XtraGrid.Views.Grid.GridView), e)
+        ' A left press on the headers is where a drag of the invoice may start (GVZag_MouseMove), as on KalkulacijeForm.
+        If sender Is GVZag AndAlso e.Button = MouseButtons.Left Then dragHitInfo = GVZag.CalcHitInfo(New Point(e.X, e.Y))
+    End Sub
+
+    ''' <summary>
+    ''' Dragging a header row (or its indicator) beyond the system's drag size carries the invoice as "RMZ_ID|RMZ_SKLADISTE"
+    ''' (Move), KalkulacijeForm's rule for its headers; the warehouse tree (TLV) allows a drop, but no code of the program
+    ''' handles a drop on it.
+    ''' </summary>
+    Private Sub GVZag_MouseMove(sender As Object, e As MouseEventArgs) Handles GVZag.MouseMove
+        If dragHitInfo Is Nothing OrElse e.Button <> MouseButtons.Left Then Exit Sub
+        Dim rectSelected As New Rectangle(New Point(dragHitInfo.HitPoint.X - SystemInformation.DragSize.Width \ 2, dragHitInfo.HitPoint.Y - SystemInformation.DragSize.Height \ 2), SystemInformation.DragSize)
+        If rectSelected.Contains(New Point(e.X, e.Y)) OrElse Not (dragHitInfo.InRow Or dragHitInfo.HitTest = DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitTest.RowIndicator) Then Exit Sub
+        Dim red As DataRow = GVZag.GetDataRow(dragHitInfo.RowHandle)
+        If red IsNot Nothing Then GCZag.DoDragDrop(CStr(red("RMZ_ID")) & "|" & CStr(red("RMZ_SKLADISTE")), DragDropEffects.Move)
     End Sub
 
     Private Sub TLV_FocusedNodeChanged(sender As Object, e As DevExpress.XtraTreeList.FocusedNodeChangedEventArgs) Handles TLV.FocusedNodeChanged
@@ -955,6 +970,70 @@ Partial Public Class FaktureForm
     Public Sub PrikaziInfoZadnjaNabavaArtiklaCallBack2(msg As String, MinMarza As Decimal, Stanje As Decimal)
         memoInfoArtikla.Text = msg
         lblSkladRaspolozivo.Text = FormatNumber(Stanje, gK)
+    End Sub
+#End Region
+
+#Region "Događaji bez rukovaoca (issue 16), drugi prolaz"
+    ''' <summary>True when a real header is focused (not the invalid handle or the auto-filter row), as the services check it.</summary>
+    Private Function FokusiranaFaktura() As Boolean
+        Return Not (GVZag.FocusedRowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle Or GVZag.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle)
+    End Function
+
+    ''' <summary>The customs duties of the focused invoice (RMObracunCarinskihDadzbinaReport, read from the service's Report_UCD_ObracunCarineKodFakture), previewed as KalkulacijeForm previews its UCD reports.</summary>
+    Private Sub btnCarinskeDadzbine_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCarinskeDadzbine.ItemClick
+        If Not FokusiranaFaktura() Then Exit Sub
+        Dim Izvjestaj As New RMObracunCarinskihDadzbinaReport(CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID)), CStr(GVZag.GetFocusedRowCellValue(colRMZ_DOK)), CDate(GVZag.GetFocusedRowCellValue(colRMZ_DATDOK)))
+        Dim printTool As New DevExpress.XtraReports.UI.ReportPrintTool(Izvjestaj)
+        printTool.ShowRibbonPreview()
+    End Sub
+
+    ''' <summary>
+    ''' The focused invoice's lines as an offer (FakturePonude_v1_v2, its export and print): version 1 without, version 2
+    ''' with the last sale's price and discount; the rows are the invoice's price check (the service's rows that carry those
+    ''' "last" columns, as RMKontrolaCijenaForm reads them for invoices).
+    ''' </summary>
+    Private Sub cm_ExportKaoPonuda_Click(sender As Object, e As EventArgs) Handles cm_ExportKaoPonuda_V1.Click, cm_ExportKaoPonuda_V2.Click
+        If GVSta.RowCount = 0 OrElse Not FokusiranaFaktura() Then Exit Sub
+        Using ponuda As New FakturePonude_v1_v2 With {.ver = If(sender Is cm_ExportKaoPonuda_V1, 1S, 2S),
+                                                      .myDT = classServisiRM.KontrolaCijena_PopulateGrid_ZaFakture(CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID)))}
+            ponuda.ShowDialog(Me)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The selected invoices (or the focused one) printed through a document template of the invoice kind (5, "Faktura" in
+    ''' the template editor), chosen in UgovoriTempleMedju, as RMNarudzbeKupacaForm's btn_Ugovori_Template prints its orders.
+    ''' </summary>
+    Private Sub btnUgovori_Template_ItemClick(sender As Object, e As EventArgs) Handles btnUgovori_Template.ItemClick, cm_FaktureTemplate.Click
+        If GVZag.RowCount = 0 OrElse GVZag.FocusedRowHandle < 0 Then Exit Sub
+        If GVZag.SelectedRowsCount = 0 Then
+            WarningMessage(LR(175))
+            Return
+        End If
+        Dim zags As String = CStr(GVZag.GetFocusedRowCellValue(colRMZ_ID))
+        If GVZag.SelectedRowsCount > 1 Then zags = String.Join(",", GVZag.GetSelectedRows().Select(Function(rh) CStr(GVZag.GetRowCellValue(rh, colRMZ_ID))))
+        Dim MedjuIzbor As New UgovoriTempleMedju With {.Owner = Me, .myPrint_Tip = 5, .myPrint_Zags = zags}
+        MedjuIzbor.Show()
+        MedjuIzbor.BringToFront()
+    End Sub
+
+    ''' <summary>A handheld scanner's lines into the focused invoice (RMCitaciForm), as KalkulacijeForm and PrijenosniceForm take them into theirs.</summary>
+    Private Sub btnMobilniCitaci_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMobilniCitaci.ItemClick, btnServisiMobilniCitaci.ItemClick
+        If Not FokusiranaFaktura() Then Exit Sub
+        Using frmRMCitaci As New RMCitaciForm(CStr(GVZag.GetFocusedRowCellValue(colRMZ_PARTNER)), "Fakture")
+            frmRMCitaci.SetCitaciCallBack = AddressOf MobilniCitaciCallBack
+            frmRMCitaci.myNoviDok = False
+            frmRMCitaci.ShowDialog(Me)
+        End Using
+    End Sub
+
+    ''' <summary>The read lines go to the service into the focused invoice (classServisiRM.MobilniCitaci_Faktura); its answer is shown and the lines reloaded.</summary>
+    Private Sub MobilniCitaciCallBack(Model As Int16, DTStavke As DataTable, noviDok As Boolean)
+        SetHourGlass(True)
+        Dim mRet As String = classServisiRM.MobilniCitaci_Faktura(CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID)), CInt(GVZag.GetFocusedRowCellValue(colRMZ_SKLADISTE)), CShort(VrstaSkladista), DTStavke, noviDok)
+        If Not String.IsNullOrEmpty(mRet) Then MyNotePad(ParsirajCloudOdgovor(mRet))
+        PopulateGridStavke(CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID)))
+        SetHourGlass(False)
     End Sub
 #End Region
 

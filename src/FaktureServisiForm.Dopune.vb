@@ -142,6 +142,20 @@ Partial Public Class FaktureServisiForm
         End If
     End Sub
 
+    ''' <summary>
+    ''' An accepted customer gives the new invoice its agreed payment days (ugovoreniDPO: the partner's, or the
+    ''' firm's initial days when the partner has none) and the due date from the document date, as the invoice
+    ''' screens' customer look-up (FaktureForm, FUFaktureForm) and RMZbirneFaktureUpitnaForm's txtKupac.Validated do.
+    ''' </summary>
+    Private Sub txtKupac_Validated(sender As Object, e As EventArgs) Handles txtKupac.Validated
+        If String.IsNullOrWhiteSpace(txtKupac.Text) Then Exit Sub
+        cPartner = New classPartneri(txtKupac.Text)
+        If cPartner.DogovoreniDPO <> 0 Then ugovoreniDPO = cPartner.DogovoreniDPO
+        cPartner.Dispose()
+        txtDpoDani.Text = CStr(ugovoreniDPO)
+        If deDatum.EditValue <> Nothing Then deDPO.EditValue = DateAdd(DateInterval.Day, ugovoreniDPO, CDate(deDatum.EditValue))
+    End Sub
+
     ''' <summary>Back from the options to the documents.</summary>
     Private Sub btnPrev_Click(sender As Object, e As EventArgs) Handles btnPrev.Click
         GroupPanel.Visible = False

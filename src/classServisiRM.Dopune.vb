@@ -490,4 +490,20 @@ Partial Public Class classServisiRM
 
 #End Region
 
+#Region " Mobilni citaci (fakture) "
+    ''' <summary>Scanner lines into an invoice, as MobilniCitaci_Kalkulacija sends them into a calculation; the callers give no date, so today is sent.</summary>
+    Friend Shared Function MobilniCitaci_Faktura(ByVal ZagID As Integer, ByVal Skladiste As Integer, ByVal VS As Short,
+                                                 ByVal DTStavke As DataTable, ByVal NoviDok As Boolean) As String
+        Dim odgovor As Integer = 0
+        Dim client As CloudRMServisi3.CloudRMServisi3Client = Servisi3()
+        Try
+            MobilniCitaci_Faktura = client.Fakture_MobilniCitaci(gFirmaGUID, ZagID, Skladiste, Today, VS, DTStavke, NoviDok, 0, 0, 0, odgovor)
+            client.Close()
+        Catch ex As Exception
+            client.Abort()
+            MobilniCitaci_Faktura = ex.Message
+        End Try
+    End Function
+#End Region
+
 End Class

@@ -25,7 +25,7 @@ Public Class JobsFUTests
     ' What the jobs start from: warehouse 1 (the one the service invoices use), a buyer and a supplier, the buyers'
     ' and the income account, a unit, two services of the price list in their group and the company's currency and
     ' supplier account, written as the server's seed (rows only).
-    Private Shared Function Podaci() As String
+    Friend Shared Function Podaci() As String
         Dim folder = Path.Combine(Path.GetTempPath(), "JobsFU_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         Dim pisi = Sub(porodica As String, tabela As String, kolone As String(), redovi As Object()())
@@ -53,7 +53,7 @@ Public Class JobsFUTests
     End Function
 
     ''' <summary>Opens the screen from its ribbon item and runs its Load, which a shown main window's MDI child gets (the test's main window stays hidden).</summary>
-    Private Shared Function Pokreni(Of T As Form)(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As T
+    Friend Shared Function Pokreni(Of T As Form)(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As T
         Dim s = Otvori(Of T)(f, strana, komanda)
         GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(s, New Object() {EventArgs.Empty})
         Return s
