@@ -1035,6 +1035,39 @@ Partial Public Class FaktureForm
         PopulateGridStavke(CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID)))
         SetHourGlass(False)
     End Sub
+
+    ''' <summary>The screen over the whole working area below the ribbon, as KalkulacijeForm's and PrijenosniceForm's btnAutoSizeForme size theirs.</summary>
+    Private Sub btnAutoSizeFrome_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAutoSizeFrome.ItemClick
+        Me.Width = Screen.PrimaryScreen.WorkingArea.Width - 40
+        Me.Height = Screen.PrimaryScreen.WorkingArea.Height - 100 - If(fmain.RibonAplikacije.Minimized, 0, 100)
+        Me.Location = New Point(20, 10)
+    End Sub
+
+    ''' <summary>
+    ''' With FEFO kind 3, the expiry label of a line whose five-character article has shelf-life days opens the article's
+    ''' lots (FEFO3PregledArtikla), as PrijenosniceForm's and OstaliForm's lblRokTrajanja; the chosen lot's code comes back
+    ''' with its expiry date (LocalFefo3CallBack).
+    ''' </summary>
+    Private Sub lblRokTrajanja_Click(sender As Object, e As EventArgs) Handles lblRokTrajanja.Click
+        If GetFirma.PracenjeFEFO <> 3 OrElse txtSifra.Text.Length <> 5 Then Exit Sub
+        Dim rowArt As DataRow = classArtikal.cacheArtikli.Rows.Find(txtSifra.Text)
+        If rowArt Is Nothing OrElse NullToNula(rowArt("ART_DANITRAJANJA")) <= 0 Then Exit Sub
+        Using f As New FEFO3PregledArtikla With {.mySifra = txtSifra.Text, .mySklad = _Konto, .myKol = CDec(ceKolicina.EditValue), .Owner = Me}
+            f.myCallBack = New Fefo3SaveDelegat(AddressOf LocalFefo3CallBack)
+            f.ShowDialog()
+        End Using
+    End Sub
+
+    Private Sub LocalFefo3CallBack(ByVal Sifra As String, ByVal BarKod As String, ByVal Lot As String, ByVal isNew As Boolean)
+        txtSifra.Focus()
+        txtSifra.Text = Sifra
+        If Sifra = "" Then Exit Sub
+        txtSifra.SelectAll()
+        ' The expiry date is read from the lot's code, so the text is set first.
+        deRokTrajanja.EditValue = clsFEFO3.GetDateFromString(txtSifra.Text)
+        ceKolicina.Focus()
+        ceKolicina.SelectAll()
+    End Sub
 #End Region
 
 End Class

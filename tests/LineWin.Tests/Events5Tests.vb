@@ -150,6 +150,8 @@ Public Class Events5Tests
                 End Try
             Next
             gOnlineOffLine = 1
+            ' The focused invoice's lines, read on a thread when the focus moved, come back before the screen goes.
+            Sacekaj(10)
         End Using
     End Sub
 
