@@ -10,14 +10,16 @@ Partial Public Class Store
 
     ''' <summary>The answer of a posting or VAT-book operation, or Nothing for any other operation.</summary>
     Private Function Knjizenje(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        ' The incoming invoices' posting and input VAT account (UlazneKnjizenje.vb).
+        Dim ulazne = UlazneKnjizenje(op, firma, ulaz) : If ulazne IsNot Nothing Then Return ulazne
         Select Case op.Name
             Case "FU_Knjizi"
                 Dim ids = Convert.ToString(ulaz("xNizFaktura")).Split(","c).Select(Function(s) s.Trim()).Where(Function(s) s <> "").Select(Function(s) CInt(s)).ToList()
                 Proknjizi(firma, ids, Convert.ToString(ulaz("VN")), Convert.ToString(ulaz("Nalog")), CDate(ulaz("DatNalog")), Convert.ToString(ulaz("Opis")))
                 Return New Dictionary(Of String, Object) From {{"", ""}}
             Case "Knjizenje_Robno"
-                ' Only the invoices (kinds 21-23) are posted here; the other documents (calculations, incoming invoices)
-                ' are answered as any other operation.
+                ' Only the invoices (kinds 21-23) are posted here (the incoming invoices before, UlazneKnjizenje.vb); the
+                ' other documents (calculations) are answered as any other operation.
                 If Not {21, 22, 23}.Contains(CInt(ulaz("VD"))) Then Return Nothing
                 Dim dokumenti = CType(ulaz("DTKnjizi"), DataTable)
                 Dim ids = dokumenti.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("ID"))).ToList()

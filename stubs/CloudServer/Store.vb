@@ -521,6 +521,8 @@ Partial Public Class Store
             Next
             For Each z As DataRow In If(ima, ds.Tables("Zaglavlja").Rows.Cast(Of DataRow)().ToArray(), {})
                 If poStavkama AndAlso CInt(z("RMZ_ID")) <> CInt(ulaz("ZagID")) Then Continue For
+                ' The list leaves out the posted ones (UlazneKnjizenje.vb).
+                If Not poStavkama AndAlso UlaznaProknjizena(ds, z("RMZ_ID")) Then Continue For
                 Dim stavke = ds.Tables(1).Select("RMZ_ID = " & CInt(z("RMZ_ID")))
                 Dim prvi = z.ItemArray.Concat({CObj(naziv("Partneri", "P_SIFRA", z("RMZ_PARTNER"), "P_NAZIV")), naziv("ObrJed", "OJ_ID", z("RMZ_OBRJED"), "OJ_NAZIV")}).ToArray()
                 If Not poStavkama Then

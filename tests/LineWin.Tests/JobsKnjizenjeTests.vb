@@ -67,11 +67,11 @@ Public Class JobsKnjizenjeTests
         Return s
     End Function
 
-    Private Shared Sub NapustiPolje(ByVal c As Control)
+    Friend Shared Sub NapustiPolje(ByVal c As Control)
         GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
     End Sub
 
-    Private Shared Sub Unesi(ByVal polje As Control, ByVal tekst As String)
+    Friend Shared Sub Unesi(ByVal polje As Control, ByVal tekst As String)
         polje.Text = tekst
         Dim e As New System.ComponentModel.CancelEventArgs()
         GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(polje, New Object() {e})
@@ -129,7 +129,7 @@ Public Class JobsKnjizenjeTests
     ''' it shows is closed), then as popuni fills it; gives how many warnings were closed. A dialog still open after
     ''' that (a refused posting) is closed.
     ''' </summary>
-    Private Shared Function Proknjizi(Of T As Form)(ByVal poziv As Action, ByVal popuni As Action(Of T), ByVal knjizi As Func(Of T, Control)) As Integer
+    Friend Shared Function Proknjizi(Of T As Form)(ByVal poziv As Action, ByVal popuni As Action(Of T), ByVal knjizi As Func(Of T, Control)) As Integer
         Dim poruke = 0, korak = 0
         Using tm As New Timer With {.Interval = 100}
             AddHandler tm.Tick, Sub()

@@ -1,0 +1,194 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports LineWin
+
+' The incoming invoices (FU page, btnUlazneFakture) posted into the general ledger as the program runs it: the
+' invoice is saved on its screen, the input VAT account is given through the screen's options, the screen's Knjizi
+' opens the goods documents' posting dialog, and the stand-in cloud server (stubs/CloudServer/UlazneKnjizenje.vb)
+' makes the order's lines from the kept invoice; the trial balance, the KUF and the VAT return read them back.
+Public Class JobsFU2Tests
+    Implements IDisposable
+
+    Private ReadOnly server As CloudServer.Server
+
+    Public Sub New()
+        Prijavi()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, Podaci(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        server.Stop()
+    End Sub
+
+    ' What the posting of invoices starts from (JobsKnjizenjeTests), and for the incoming ones: the supplier D1, the
+    ' suppliers' (type 153), input VAT and two cost accounts, two services bought with their cost account, the order
+    ' type 20 and the company's suppliers' account.
+    Private Shared Function Podaci() As String
+        Dim folder = JobsKnjizenjeTests.Podaci()
+        Dim dodaj = Sub(porodica As String, redovi As Object()())
+                        Dim datoteka = Path.Combine(folder, porodica & ".xml")
+                        Dim ds As New DataSet()
+                        ds.ReadXml(datoteka)
+                        For Each r In redovi
+                            ds.Tables(0).Rows.Add(r)
+                        Next
+                        ds.WriteXml(datoteka, XmlWriteMode.IgnoreSchema)
+                    End Sub
+        dodaj("Partneri", {New Object() {"D1", "Dobavljac d.o.o.", "254", "4200000000002", 1}})
+        dodaj("Konta", {New Object() {"4320", "Dobavljaci u zemlji", "153", 1}, New Object() {"2700", "Ulazni PDV", Nothing, 1},
+                        New Object() {"5400", "Troskovi telefona", Nothing, 1}, New Object() {"5500", "Troskovi zakupa", Nothing, 1}})
+        dodaj("Artikli", {New Object() {"T1", "Telefon", "kom", "1", "E", Nothing, Nothing, "0", "0", "5400"}, New Object() {"T2", "Zakup", "kom", "1", "E", Nothing, Nothing, "0", "0", "5500"}})
+        dodaj("VrsteNaloga", {New Object() {"20", "Ulazne fakture", 1}})
+        Dim firma = Path.Combine(folder, DemoFirma, "MojaFirma.xml")
+        Dim mf As New DataSet()
+        mf.ReadXml(firma)
+        mf.Tables(0).Columns.Add("KontoDobavljacBHPravno")
+        mf.Tables(0).Rows(0)("KontoDobavljacBHPravno") = "4320"
+        mf.WriteXml(firma, XmlWriteMode.IgnoreSchema)
+        Return folder
+    End Function
+
+    ''' <summary>Runs the call; the input box it opens gets its proposal accepted (OK); gives how many boxes were answered.</summary>
+    Private Shared Function Prihvati(ByVal poziv As Action) As Integer
+        Dim n = 0
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim m = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal)
+                                   If m Is Nothing Then Exit Sub
+                                   n += 1
+                                   Dim ok = m.Controls.Cast(Of Control)().OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = DialogResult.OK OrElse b.Text.Replace("&", "") = "OK")
+                                   If ok Is Nothing Then m.Close() Else ok.PerformClick()
+                               End Sub
+            t.Start()
+            poziv()
+            t.Stop()
+        End Using
+        Return n
+    End Function
+
+    ''' <summary>
+    ''' An incoming invoice of D1 (UR-1: gross 240, deductible VAT 34, non-deductible 6; cost lines T1 120, T2 86) saved
+    ''' on its screen, then posted from its list on order 20-1: first refused for want of the input VAT account (a
+    ''' warning), which the screen's option 3 then asks for (2700 proposed, accepted); the posting dialog warns once
+    ''' without the order's number. The posted invoice leaves the list.
+    ''' </summary>
+    Private Shared Sub ProknjizenaUlazna(ByVal f As MainForm)
+        Dim u = JobsKnjizenjeTests.Pokreni(Of UlazneFaktureForm)(f, f.rpFU, f.btnUlazneFakture)
+        Klik(u.btnNovi)
+        u.txtBrojRacuna.Text = "UR-1"
+        u.deDatum.EditValue = Today
+        JobsKnjizenjeTests.Unesi(u.txtDobavljac, "D1")
+        JobsKnjizenjeTests.Unesi(u.txtObrJed, "1")
+        u.ceIznosSaPDV.EditValue = 240D
+        u.cePDVDa.EditValue = 34D
+        u.cePDVNe.EditValue = 6D
+        For Each trosak In {({"T1", "120"}), ({"T2", "86"})}
+            JobsKnjizenjeTests.Unesi(u.txtSifra, trosak(0))
+            u.ceKolicina.EditValue = 1D
+            u.ceIznosTroska.EditValue = CDec(trosak(1))
+            Klik(u.btnSniniSta)
+        Next
+        Klik(u.btnSnimi)
+        u.Close()
+
+        u = JobsKnjizenjeTests.Pokreni(Of UlazneFaktureForm)(f, f.rpFU, f.btnUlazneFakture)
+        Try
+            Assert.True(SacekajDok(Function() u.GView.RowCount = 1))
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(u.btnKnjizi)))
+            Assert.Equal(1, Prihvati(Sub() u.cboOpcije.EditValue = CShort(3)))
+            Dim poruke = JobsKnjizenjeTests.Proknjizi(Of KnjizenjeRobnoForm)(Sub() Klik(u.btnKnjizi),
+                                                                              Sub(d)
+                                                                                  d.lueVN.EditValue = "20"
+                                                                                  d.txtNalog.Text = "1"
+                                                                              End Sub, Function(d) d.btnKnjizi)
+            Assert.Equal(1, poruke)
+            Assert.Equal(0, u.GView.RowCount)
+        Finally
+            Sacekaj(10)
+            u.Close()
+        End Try
+    End Sub
+
+    ' An incoming invoice posted from its list (as ProknjizenaUlazna): the trial balance of the year shows the order
+    ' the server made from the kept invoice: each cost line's account debited with its amount (the non-deductible VAT
+    ' in them), the input VAT account with the deductible VAT, the suppliers' account credited with the gross. A new
+    ' opening of the screen keeps the input VAT account and lists no invoice.
+    <Fact>
+    Public Sub PostedIncomingInvoiceShowsAsAnOrderInTheTrialBalance()
+        JobsKnjizenjeTests.Sifre()
+        Using f As New MainForm
+            Dim h = f.Handle
+            ProknjizenaUlazna(f)
+            Assert.Contains("20-1-" & Now.Year, classGKDnevni.PopulateTreeListView(0, 0, CShort(Now.Year)).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("LokalniID"))))
+            Dim b = JobsKnjizenjeTests.Pokreni(Of GKBrutoBilansForm)(f, f.rpGK, f.GKBrutoBilans)
+            Try
+                b.deOdDatum.EditValue = New Date(Now.Year, 1, 1)
+                b.deDoDatum.EditValue = New Date(Now.Year, 12, 31)
+                Using r = CType(b.NapraviIzvjestaj(), GKBrutoBilans)
+                    Assert.Equal({"2700:34.00/0.00", "4320:0.00/240.00", "5400:120.00/0.00", "5500:86.00/0.00"}, JobsKnjizenjeTests.Stanja(r.RmIzvjestaji1.Tables("BrutoBilans")))
+                End Using
+            Finally
+                b.Close()
+            End Try
+            Dim u = JobsKnjizenjeTests.Pokreni(Of UlazneFaktureForm)(f, f.rpFU, f.btnUlazneFakture)
+            Sacekaj(10)
+            Assert.Equal(0, u.GView.RowCount)
+            ' The input VAT account is kept: what the screen's Load and the warehouses' proposal read.
+            Assert.Equal("2700", classSklad.PrijedlogKontaPretporeza(1, True))
+            u.Close()
+        End Using
+    End Sub
+
+    ' The KUF (gkKUF) of the year after the incoming invoice is posted: one row, the supplier with the invoice's base
+    ' (gross less both VATs), its deductible VAT and gross; the KIF (gkKIF) stays empty.
+    <Fact>
+    Public Sub KufShowsThePostedIncomingInvoicesVat()
+        JobsKnjizenjeTests.Sifre()
+        Using f As New MainForm
+            Dim h = f.Handle
+            ProknjizenaUlazna(f)
+            For Each par In {Tuple.Create(CObj(f.gkKUF), 1), Tuple.Create(CObj(f.gkKIF), 0)}
+                Dim k = JobsKnjizenjeTests.Pokreni(Of GKKUFKIFForm)(f, f.rpGK, par.Item1)
+                Try
+                    Assert.Equal(par.Item2, k.GView.RowCount)
+                    If par.Item2 = 1 Then
+                        Assert.Equal("D1", k.GView.GetRowCellValue(0, "P_SIFRA"))
+                        Assert.Equal("Dobavljac d.o.o.", k.GView.GetRowCellValue(0, "PARTNER"))
+                        Assert.Equal("UR-1", k.GView.GetRowCellValue(0, "DOK"))
+                        Assert.Equal({200D, 34D, 240D}, {"PDV1", "PDV2", "IZNOS"}.Select(Function(c) CDec(k.GView.GetRowCellValue(0, c))).ToArray())
+                    End If
+                Finally
+                    k.Close()
+                End Try
+            Next
+        End Using
+    End Sub
+
+    ' The VAT return (gkPDVPrijava) for the year: the purchases' base (21) and the input VAT (41) of the posted
+    ' incoming invoice; nothing was sold (11, 51).
+    <Fact>
+    Public Sub VatReturnTotalsThePostedIncomingInvoicesBaseAndInputVat()
+        JobsKnjizenjeTests.Sifre()
+        Using f As New MainForm
+            Dim h = f.Handle
+            ProknjizenaUlazna(f)
+            Dim b = JobsKnjizenjeTests.Pokreni(Of GKBrutoBilansForm)(f, f.rpGK, f.gkPDVPrijava)
+            Dim jezik = gLanguage
+            Try
+                b.deOdDatum.EditValue = New Date(Now.Year, 1, 1)
+                b.deDoDatum.EditValue = New Date(Now.Year, 12, 31)
+                ' The report reads the language that the main window's language menu sets (as JobsKnjizenjeTests).
+                gLanguage = "Bosanski"
+                Using r = CType(b.NapraviIzvjestaj(), GKPDVObrazacReport)
+                    Dim p = r.RmIzvjestaji1.Tables("PDVObrazac").Rows(0)
+                    Assert.Equal({0D, 0D, 200D, 34D}, {"P11", "P51", "P21", "P41"}.Select(Function(c) CDec(p(c))).ToArray())
+                End Using
+            Finally
+                gLanguage = jezik
+                b.Close()
+            End Try
+        End Using
+    End Sub
+
+End Class
