@@ -12,6 +12,8 @@ Partial Public Class Store
     Private Function Knjizenje(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
         ' The incoming invoices' posting and input VAT account (UlazneKnjizenje.vb).
         Dim ulazne = UlazneKnjizenje(op, firma, ulaz) : If ulazne IsNot Nothing Then Return ulazne
+        ' The VAT books' prints (KnjigePDV.vb).
+        Dim ispis = IspisKnjigePDV(op, firma, ulaz) : If ispis IsNot Nothing Then Return ispis
         Select Case op.Name
             Case "FU_Knjizi"
                 Dim ids = Convert.ToString(ulaz("xNizFaktura")).Split(","c).Select(Function(s) s.Trim()).Where(Function(s) s <> "").Select(Function(s) CInt(s)).ToList()

@@ -191,4 +191,80 @@ Public Class JobsFU2Tests
         End Using
     End Sub
 
+    ''' <summary>Clicks the VAT book's Print and, on its panel for the year, Print: the preview opens (closed again).</summary>
+    Private Shared Sub Ispisi(ByVal k As GKKUFKIFForm)
+        Klik(k.btnPrintaj)
+        k.deOdDatuma.EditValue = New Date(Now.Year, 1, 1)
+        k.deDoDatuma.EditValue = New Date(Now.Year, 12, 31)
+        Dim prije = Application.OpenForms.Cast(Of Form)().ToList()
+        Klik(k.btnPrintPrint)
+        Application.OpenForms.Cast(Of Form)().Except(prije).Single().Close()
+    End Sub
+
+    ''' <summary>Runs the call with the language that the main window's language menu sets (its default), which the test's hidden main window never builds; the reports read it.</summary>
+    Private Shared Sub UJeziku(ByVal poziv As Action)
+        Dim jezik = gLanguage
+        gLanguage = "Bosanski"
+        Try
+            poziv()
+        Finally
+            gLanguage = jezik
+        End Try
+    End Sub
+
+    ' The KUF's print (gkKUF: Print, then Print on its panel) opens its preview; the report's rows, as it reads them
+    ' for the year, give the posted incoming invoice under the headings the report names: the supplier's invoice
+    ' number, name and tax number, the amount without VAT, with it, the VAT in it, the deductible and non-deductible
+    ' VAT; its totals the deductible VAT of the book and of the ledger (the input VAT account).
+    <Fact>
+    Public Sub KufPrintGivesThePostedIncomingInvoiceUnderItsHeadings()
+        JobsKnjizenjeTests.Sifre()
+        Using f As New MainForm
+            Dim h = f.Handle
+            ProknjizenaUlazna(f)
+            Dim k = JobsKnjizenjeTests.Pokreni(Of GKKUFKIFForm)(f, f.rpGK, f.gkKUF)
+            Try
+                UJeziku(Sub() Ispisi(k))
+            Finally
+                k.Close()
+            End Try
+            UJeziku(Sub()
+                        Using r As New GKKUFKIFReport("KUF", New Date(Now.Year, 1, 1), New Date(Now.Year, 12, 31), "%", "", "")
+                            Dim red = r.RmIzvjestaji1.Tables("KUFKIF").Rows.Cast(Of DataRow)().Single()
+                            Assert.Equal({"1", "UR-1", "Dobavljac d.o.o.", "4200000000002"}, {"F01", "F02", "F04", "F05"}.Select(Function(c) CStr(red(c))).ToArray())
+                            Assert.Equal({200D, 240D, 0D, 40D, 34D, 6D}, {"F06", "F07", "F08", "F09", "F10", "F11"}.Select(Function(c) CDec(red(c))).ToArray())
+                            Assert.Equal({FormatNumber(34D, 2), FormatNumber(34D, 2)}, {r.txtPDV.Text, r.txtF27.Text})
+                        End Using
+                    End Sub)
+        End Using
+    End Sub
+
+    ' The extended KIF print (gkKIF: Print, "extended" checked) after the service invoice is posted (as
+    ' JobsKnjizenjeTests): the preview opens; the report's rows give the invoice under the KIF's headings (the
+    ' amount, the base, the VAT), and its recapitulation the income of the book and of the ledger's income accounts,
+    ' the VAT of the book and of the ledger (the output VAT account).
+    <Fact>
+    Public Sub ExtendedKifPrintRecapitulatesTheBookAgainstTheLedger()
+        JobsKnjizenjeTests.Sifre()
+        Using f As New MainForm
+            Dim h = f.Handle
+            JobsKnjizenjeTests.ProknjizenaFaktura(f)
+            Dim k = JobsKnjizenjeTests.Pokreni(Of GKKUFKIFForm)(f, f.rpGK, f.gkKIF)
+            Try
+                k.ceProsireni.Checked = True
+                UJeziku(Sub() Ispisi(k))
+            Finally
+                k.Close()
+            End Try
+            UJeziku(Sub()
+                        Using r As New GKKIFProsireniReport(New Date(Now.Year, 1, 1), New Date(Now.Year, 12, 31), "%", 0, "", 0)
+                            Dim red = r.RmIzvjestaji1.Tables("KUFKIF").Rows.Cast(Of DataRow)().Single()
+                            Assert.Equal({"F-1", "Kupac d.o.o."}, {"F02", "F04"}.Select(Function(c) CStr(red(c))).ToArray())
+                            Assert.Equal({222.3D, 190D, 32.3D}, {"F06", "F10", "F11"}.Select(Function(c) CDec(red(c))).ToArray())
+                            Assert.Equal({FormatNumber(190D, 2), FormatNumber(190D, 2), FormatNumber(32.3D, 2), FormatNumber(32.3D, 2)}, {r.txtPrihodi.Text, r.txtSestica.Text, r.txtPDV.Text, r.txtF47.Text})
+                        End Using
+                    End Sub)
+        End Using
+    End Sub
+
 End Class

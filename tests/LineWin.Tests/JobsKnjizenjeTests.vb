@@ -154,7 +154,7 @@ Public Class JobsKnjizenjeTests
     End Function
 
     ''' <summary>A service invoice of K1 (U1 2 h, U2 3 h: net 190, VAT 32.30) saved on its screen, then posted from it on order 10-1; gives the invoice's id.</summary>
-    Private Shared Function ProknjizenaFaktura(ByVal f As MainForm) As Integer
+    Friend Shared Function ProknjizenaFaktura(ByVal f As MainForm) As Integer
         Dim s = Pokreni(Of FUFaktureForm)(f, f.rpFU, f.btnFaktureUsluga)
         Try
             Klik(s.btnNovoZaglavlje)
