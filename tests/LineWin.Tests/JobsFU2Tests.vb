@@ -239,6 +239,59 @@ Public Class JobsFU2Tests
         End Using
     End Sub
 
+    ' An advance invoice of services (FUFaktureForm, kind of invoice "Avansna faktura"; U1 2 h, U2 3 h: gross 222.30)
+    ' is listed by the advance invoices' reversal (btnFUServisStronoAvansneFakture) with its buyer and amount; Create
+    ' with no row chosen warns, with it chosen makes the reversal: a new invoice of the lines negated, the advance
+    ' invoice marked reversed, which a new opening of the list no longer shows.
+    <Fact>
+    Public Sub AdvanceInvoiceIsListedReversedByANegatedCopyAndLeavesTheList()
+        JobsKnjizenjeTests.Sifre()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim s = JobsKnjizenjeTests.Pokreni(Of FUFaktureForm)(f, f.rpFU, f.btnFaktureUsluga)
+            Klik(s.btnNovoZaglavlje)
+            s.txtBroj.Text = "AV-1"
+            s.ComboVrstaFakture.SelectedIndex = 1
+            s.txtKontoPar.Text = "2110" : JobsKnjizenjeTests.NapustiPolje(s.txtKontoPar)
+            s.txtKupac.Text = "K1" : JobsKnjizenjeTests.NapustiPolje(s.txtKupac)
+            s.txtObrJed.Text = "1" : JobsKnjizenjeTests.NapustiPolje(s.txtObrJed)
+            Klik(s.btnSnimiZag)
+            Assert.True(SacekajDok(Function() CInt(s.GVZag.GetFocusedRowCellValue(s.colID)) > 0))
+            Dim id = CInt(s.GVZag.GetFocusedRowCellValue(s.colID))
+            For Each stavka In {({"U1", "2"}), ({"U2", "3"})}
+                Klik(s.btnNovaStavka)
+                JobsKnjizenjeTests.Unesi(s.txtSifra, stavka(0))
+                s.ceKolicina.EditValue = CDec(stavka(1))
+                JobsKnjizenjeTests.NapustiPolje(s.ceKolicina)
+                Klik(s.btnSnimiSta)
+            Next
+            Assert.True(SacekajDok(Function() classRMSta.PopulateGridStaFakt(id).Rows.Count = 2))
+            Sacekaj(10)
+            s.Close()
+
+            Dim a = JobsKnjizenjeTests.Pokreni(Of ALServisStornoAvansneFakture)(f, f.rpFU, f.btnFUServisStronoAvansneFakture)
+            Assert.Equal(1, a.GView.RowCount)
+            Assert.Equal({"AV-1", "K1", "Kupac d.o.o."}, {"RMZ_DOK", "RMZ_PARTNER", "P_NAZIV"}.Select(Function(c) CStr(a.GView.GetRowCellValue(0, c))).ToArray())
+            Assert.Equal(222.3D, CDec(a.GView.GetRowCellValue(0, "IZNOS")))
+            a.GView.ClearSelection()
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(a.btnKreiraj)))
+            a.GView.SelectRow(0)
+            Klik(a.btnKreiraj)
+            Assert.True(a.IsDisposed OrElse Not a.Visible)
+
+            ' The service invoices now list the reversal beside the advance invoice, its lines negated.
+            s = JobsKnjizenjeTests.Pokreni(Of FUFaktureForm)(f, f.rpFU, f.btnFaktureUsluga)
+            Assert.Equal(2, s.GVZag.RowCount)
+            Dim storno = Enumerable.Range(0, 2).Select(Function(i) CInt(s.GVZag.GetRowCellValue(i, s.colID))).Single(Function(x) x <> id)
+            Sacekaj(10)
+            s.Close()
+            Assert.Equal(-190D, classRMSta.PopulateGridStaFakt(storno).Rows.Cast(Of DataRow)().Sum(Function(r) CDec(r("RMS_IZLAZVPV"))))
+            Dim ponovo = JobsKnjizenjeTests.Pokreni(Of ALServisStornoAvansneFakture)(f, f.rpFU, f.btnFUServisStronoAvansneFakture)
+            Assert.Equal(0, ponovo.GView.RowCount)
+            ponovo.Close()
+        End Using
+    End Sub
+
     ' The extended KIF print (gkKIF: Print, "extended" checked) after the service invoice is posted (as
     ' JobsKnjizenjeTests): the preview opens; the report's rows give the invoice under the KIF's headings (the
     ' amount, the base, the VAT), and its recapitulation the income of the book and of the ledger's income accounts,
