@@ -21,6 +21,35 @@ Partial Public Class Store
                 Return New Dictionary(Of String, Object) From {{"", ""}}
             Case "UF_KontoPretPorez_Load"
                 Return New Dictionary(Of String, Object) From {{"", KontoPretporeza(firma)}}
+            Case "UF_PovratNalogaGrid"
+                ' The orders of the year (xPeriod) the incoming invoices were posted on.
+                Dim t As New DataTable("Nalozi")
+                t.Columns.Add("VN") : t.Columns.Add("NALOG") : t.Columns.Add("DATNALOG", GetType(Date))
+                SyncLock _lock
+                    Dim uf = Kept(firma, "UF", False)
+                    If uf IsNot Nothing AndAlso uf.Tables.Contains("Knjizene") Then
+                        For Each g In uf.Tables("Knjizene").Rows.Cast(Of DataRow)().Where(Function(r) CDate(r("RMZ_DATNALOG")).Year.ToString() = Convert.ToString(ulaz("xPeriod"))).
+                                      GroupBy(Function(r) Tekst(r, "RMZ_VN") & "|" & Tekst(r, "RMZ_NALOG") & "|" & CDate(r("RMZ_DATNALOG")).ToString("s"))
+                            t.Rows.Add(g.First()("RMZ_VN"), g.First()("RMZ_NALOG"), g.First()("RMZ_DATNALOG"))
+                        Next
+                    End If
+                End SyncLock
+                Dim ds As New DataSet("Nalozi")
+                ds.Tables.Add(t)
+                Return New Dictionary(Of String, Object) From {{"", ds}}
+            Case "BrisiNalog"
+                ' An order deleted from the ledger (the take-back's BrisiNalog) gives its incoming invoices back to their
+                ' list; its lines are removed as any order's (Store.vb).
+                SyncLock _lock
+                    Dim uf = Kept(firma, "UF", False)
+                    If uf IsNot Nothing AndAlso uf.Tables.Contains("Knjizene") Then
+                        For Each r In uf.Tables("Knjizene").Rows.Cast(Of DataRow)().Where(Function(x) Tekst(x, "RMZ_VN") = Convert.ToString(ulaz("VN")) AndAlso Tekst(x, "RMZ_NALOG") = Convert.ToString(ulaz("Nalog")) AndAlso
+                                                                                              CDate(x("RMZ_DATNALOG")).Year = CInt(ulaz("Godina"))).ToList()
+                            uf.Tables("Knjizene").Rows.Remove(r)
+                        Next
+                    End If
+                End SyncLock
+                Return Nothing
             Case "Knjizenje_Robno"
                 If CInt(ulaz("VD")) <> 61 Then Return Nothing
                 Dim dokumenti = CType(ulaz("DTKnjizi"), DataTable)

@@ -140,6 +140,35 @@ Public Class JobsFU2Tests
         End Using
     End Sub
 
+    ' The take-back of the incoming invoices' orders (btnPovratUlazneFakture): the list of the year gives the order
+    ' 20-1 the invoice was posted on; its question closed unanswered takes nothing back, answered yes the order leaves
+    ' the ledger and its list, and the invoice comes back to the incoming invoices' list.
+    <Fact>
+    Public Sub TakingBackTheOrderReturnsTheIncomingInvoiceToItsList()
+        JobsKnjizenjeTests.Sifre()
+        Using f As New MainForm
+            Dim h = f.Handle
+            ProknjizenaUlazna(f)
+            Dim p = JobsKnjizenjeTests.Pokreni(Of GKPovratNalogaForm)(f, f.rpFU, f.btnPovratUlazneFakture)
+            Try
+                Assert.Equal(1, p.GVNalozi.RowCount)
+                Assert.Equal({"20", "1"}, {"VN", "NALOG"}.Select(Function(c) CStr(p.GVNalozi.GetRowCellValue(0, c))).ToArray())
+                Assert.Equal(1, ZatvoriPoruke(Sub() Klik(p.btnPovrat)))
+                Assert.Equal(1, p.GVNalozi.RowCount)
+                Assert.Equal(1, JobsKnjizenjeTests.Odgovori(Sub() Klik(p.btnPovrat)))
+                Assert.Equal(0, p.GVNalozi.RowCount)
+            Finally
+                p.Close()
+            End Try
+            Assert.DoesNotContain("20-1-" & Now.Year, classGKDnevni.PopulateTreeListView(0, 0, CShort(Now.Year)).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("LokalniID"))))
+            Dim u = JobsKnjizenjeTests.Pokreni(Of UlazneFaktureForm)(f, f.rpFU, f.btnUlazneFakture)
+            Assert.True(SacekajDok(Function() u.GView.RowCount = 1))
+            Assert.Equal("UR-1", u.GView.GetRowCellValue(0, "RMZ_DOKPRATECI"))
+            Sacekaj(10)
+            u.Close()
+        End Using
+    End Sub
+
     ' The KUF (gkKUF) of the year after the incoming invoice is posted: one row, the supplier with the invoice's base
     ' (gross less both VATs), its deductible VAT and gross; the KIF (gkKIF) stays empty.
     <Fact>
