@@ -268,56 +268,97 @@ Public Class JobsFU2Tests
         End Using
     End Sub
 
-    ' An advance invoice of services (FUFaktureForm, kind of invoice "Avansna faktura"; U1 2 h, U2 3 h: gross 222.30)
-    ' is listed by the advance invoices' reversal (btnFUServisStronoAvansneFakture) with its buyer and amount; Create
-    ' with no row chosen warns, with it chosen makes the reversal: a new invoice of the lines negated, the advance
-    ' invoice marked reversed, which a new opening of the list no longer shows.
+    ''' <summary>
+    ''' An advance invoice of services (FUFaktureForm, kind of invoice "Avansna faktura"; U1 2 h, U2 3 h: gross 222.30)
+    ''' listed by the advance invoices' reversal (btnFUServisStronoAvansneFakture) with its buyer and amount; Create with
+    ''' no row chosen warns, with it chosen makes the reversal (a new invoice of the lines negated). Gives the advance
+    ''' invoice's and the reversal's ids.
+    ''' </summary>
+    Private Shared Function StorniranaAvansna(ByVal f As MainForm) As Integer()
+        Dim s = JobsKnjizenjeTests.Pokreni(Of FUFaktureForm)(f, f.rpFU, f.btnFaktureUsluga)
+        Klik(s.btnNovoZaglavlje)
+        s.txtBroj.Text = "AV-1"
+        s.ComboVrstaFakture.SelectedIndex = 1
+        s.txtKontoPar.Text = "2110" : JobsKnjizenjeTests.NapustiPolje(s.txtKontoPar)
+        s.txtKupac.Text = "K1" : JobsKnjizenjeTests.NapustiPolje(s.txtKupac)
+        s.txtObrJed.Text = "1" : JobsKnjizenjeTests.NapustiPolje(s.txtObrJed)
+        Klik(s.btnSnimiZag)
+        Assert.True(SacekajDok(Function() CInt(s.GVZag.GetFocusedRowCellValue(s.colID)) > 0))
+        Dim id = CInt(s.GVZag.GetFocusedRowCellValue(s.colID))
+        For Each stavka In {({"U1", "2"}), ({"U2", "3"})}
+            Klik(s.btnNovaStavka)
+            JobsKnjizenjeTests.Unesi(s.txtSifra, stavka(0))
+            s.ceKolicina.EditValue = CDec(stavka(1))
+            JobsKnjizenjeTests.NapustiPolje(s.ceKolicina)
+            Klik(s.btnSnimiSta)
+        Next
+        Assert.True(SacekajDok(Function() classRMSta.PopulateGridStaFakt(id).Rows.Count = 2))
+        Sacekaj(10)
+        s.Close()
+
+        Dim a = JobsKnjizenjeTests.Pokreni(Of ALServisStornoAvansneFakture)(f, f.rpFU, f.btnFUServisStronoAvansneFakture)
+        Assert.Equal(1, a.GView.RowCount)
+        Assert.Equal({"AV-1", "K1", "Kupac d.o.o."}, {"RMZ_DOK", "RMZ_PARTNER", "P_NAZIV"}.Select(Function(c) CStr(a.GView.GetRowCellValue(0, c))).ToArray())
+        Assert.Equal(222.3D, CDec(a.GView.GetRowCellValue(0, "IZNOS")))
+        a.GView.ClearSelection()
+        Assert.Equal(1, ZatvoriPoruke(Sub() Klik(a.btnKreiraj)))
+        a.GView.SelectRow(0)
+        Klik(a.btnKreiraj)
+        Assert.True(a.IsDisposed OrElse Not a.Visible)
+
+        ' The service invoices now list the reversal beside the advance invoice.
+        s = JobsKnjizenjeTests.Pokreni(Of FUFaktureForm)(f, f.rpFU, f.btnFaktureUsluga)
+        Assert.Equal(2, s.GVZag.RowCount)
+        Dim storno = Enumerable.Range(0, 2).Select(Function(i) CInt(s.GVZag.GetRowCellValue(i, s.colID))).Single(Function(x) x <> id)
+        Sacekaj(10)
+        s.Close()
+        Return {id, storno}
+    End Function
+
+    ' An advance invoice reversed (StorniranaAvansna): the reversal's lines are the advance invoice's negated, and
+    ' the advance invoice, marked reversed, leaves the list of those to reverse.
     <Fact>
     Public Sub AdvanceInvoiceIsListedReversedByANegatedCopyAndLeavesTheList()
         JobsKnjizenjeTests.Sifre()
         Using f As New MainForm
             Dim h = f.Handle
-            Dim s = JobsKnjizenjeTests.Pokreni(Of FUFaktureForm)(f, f.rpFU, f.btnFaktureUsluga)
-            Klik(s.btnNovoZaglavlje)
-            s.txtBroj.Text = "AV-1"
-            s.ComboVrstaFakture.SelectedIndex = 1
-            s.txtKontoPar.Text = "2110" : JobsKnjizenjeTests.NapustiPolje(s.txtKontoPar)
-            s.txtKupac.Text = "K1" : JobsKnjizenjeTests.NapustiPolje(s.txtKupac)
-            s.txtObrJed.Text = "1" : JobsKnjizenjeTests.NapustiPolje(s.txtObrJed)
-            Klik(s.btnSnimiZag)
-            Assert.True(SacekajDok(Function() CInt(s.GVZag.GetFocusedRowCellValue(s.colID)) > 0))
-            Dim id = CInt(s.GVZag.GetFocusedRowCellValue(s.colID))
-            For Each stavka In {({"U1", "2"}), ({"U2", "3"})}
-                Klik(s.btnNovaStavka)
-                JobsKnjizenjeTests.Unesi(s.txtSifra, stavka(0))
-                s.ceKolicina.EditValue = CDec(stavka(1))
-                JobsKnjizenjeTests.NapustiPolje(s.ceKolicina)
-                Klik(s.btnSnimiSta)
-            Next
-            Assert.True(SacekajDok(Function() classRMSta.PopulateGridStaFakt(id).Rows.Count = 2))
-            Sacekaj(10)
-            s.Close()
-
-            Dim a = JobsKnjizenjeTests.Pokreni(Of ALServisStornoAvansneFakture)(f, f.rpFU, f.btnFUServisStronoAvansneFakture)
-            Assert.Equal(1, a.GView.RowCount)
-            Assert.Equal({"AV-1", "K1", "Kupac d.o.o."}, {"RMZ_DOK", "RMZ_PARTNER", "P_NAZIV"}.Select(Function(c) CStr(a.GView.GetRowCellValue(0, c))).ToArray())
-            Assert.Equal(222.3D, CDec(a.GView.GetRowCellValue(0, "IZNOS")))
-            a.GView.ClearSelection()
-            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(a.btnKreiraj)))
-            a.GView.SelectRow(0)
-            Klik(a.btnKreiraj)
-            Assert.True(a.IsDisposed OrElse Not a.Visible)
-
-            ' The service invoices now list the reversal beside the advance invoice, its lines negated.
-            s = JobsKnjizenjeTests.Pokreni(Of FUFaktureForm)(f, f.rpFU, f.btnFaktureUsluga)
-            Assert.Equal(2, s.GVZag.RowCount)
-            Dim storno = Enumerable.Range(0, 2).Select(Function(i) CInt(s.GVZag.GetRowCellValue(i, s.colID))).Single(Function(x) x <> id)
-            Sacekaj(10)
-            s.Close()
-            Assert.Equal(-190D, classRMSta.PopulateGridStaFakt(storno).Rows.Cast(Of DataRow)().Sum(Function(r) CDec(r("RMS_IZLAZVPV"))))
+            Dim ids = StorniranaAvansna(f)
+            Assert.Equal(-190D, classRMSta.PopulateGridStaFakt(ids(1)).Rows.Cast(Of DataRow)().Sum(Function(r) CDec(r("RMS_IZLAZVPV"))))
             Dim ponovo = JobsKnjizenjeTests.Pokreni(Of ALServisStornoAvansneFakture)(f, f.rpFU, f.btnFUServisStronoAvansneFakture)
             Assert.Equal(0, ponovo.GView.RowCount)
             ponovo.Close()
+        End Using
+    End Sub
+
+    ' The advance invoices' links to their reversals (btnFUAvansneStornoAvansne) after a reversal: the advance invoice
+    ' is linked ("Da") to it, nothing is unlinked; linking it again is refused (a message), the release unlinks them,
+    ' which a new opening shows ("Ne", the reversal among the unlinked); the link binds them again.
+    <Fact>
+    Public Sub AdvanceInvoiceIsReleasedFromItsReversalAndLinkedAgain()
+        JobsKnjizenjeTests.Sifre()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim ids = StorniranaAvansna(f)
+            Dim p = JobsKnjizenjeTests.Pokreni(Of ALAvansneFakturePovezivanje)(f, f.rpFU, f.btnFUAvansneStornoAvansne)
+            Assert.Equal({"AV-1", "Da", CStr(ids(1))}, {"RMZ_DOK", "POVEZANA", "RMZ_OTAC_ID"}.Select(Function(c) CStr(p.GVAvansne.GetRowCellValue(0, c))).ToArray())
+            Assert.Equal(ids(1), CInt(p.GVStornePovezane.GetRowCellValue(0, "RMZ_ID")))
+            Assert.Equal(-222.3D, CDec(p.GVStornePovezane.GetRowCellValue(0, "IZNOS")))
+            Assert.Equal(0, p.GVStorneNepovezane.RowCount)
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(p.btnUp)))
+            Klik(p.btnDown)
+            Assert.Equal(0, p.GVStornePovezane.RowCount)
+            p.Close()
+
+            p = JobsKnjizenjeTests.Pokreni(Of ALAvansneFakturePovezivanje)(f, f.rpFU, f.btnFUAvansneStornoAvansne)
+            Assert.Equal("Ne", CStr(p.GVAvansne.GetRowCellValue(0, "POVEZANA")))
+            Assert.Equal(ids(1), CInt(p.GVStorneNepovezane.GetRowCellValue(0, "RMZ_ID")))
+            Klik(p.btnUp)
+            Assert.Equal(0, p.GVStorneNepovezane.RowCount)
+            p.Close()
+            p = JobsKnjizenjeTests.Pokreni(Of ALAvansneFakturePovezivanje)(f, f.rpFU, f.btnFUAvansneStornoAvansne)
+            Assert.Equal("Da", CStr(p.GVAvansne.GetRowCellValue(0, "POVEZANA")))
+            Assert.Equal(1, p.GVStornePovezane.RowCount)
+            p.Close()
         End Using
     End Sub
 
