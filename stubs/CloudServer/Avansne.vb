@@ -19,7 +19,8 @@ Partial Public Class Store
                     Dim z = AvansneZaglavlja(firma).FirstOrDefault(Function(r) CInt(r("RMZ_ID")) = id)
                     If z IsNot Nothing Then z("RMZ_OTAC_ID") = If(op.Name.EndsWith("Oslobodi"), 0, CInt(If(op.Name.StartsWith("Oznaci"), ulaz("NovaStornoID"), ulaz("OtacID"))))
                 End SyncLock
-                Return New Dictionary(Of String, Object) From {{"", ""}}
+                ' The mark answers nothing; the link and the release an empty message.
+                Return If(op.Name.StartsWith("Oznaci"), New Dictionary(Of String, Object), New Dictionary(Of String, Object) From {{"", ""}})
             Case "Servis_Strono_Avansne_Fakture_PopulateDG", "Servis_Avansne_Fakture_Povezivanje_0", "Servis_Avansne_Fakture_Povezivanje_1", "Servis_Avansne_Fakture_Povezivanje_2"
                 Dim kolone = If(op.Name.StartsWith("Servis_Strono"), {"RMZ_ID", "RMZ_DOK", "RMZ_DATDOK", "RMZ_PARTNER", "P_NAZIV", "RMZ_OBRJED", "RMZ_VN", "RMZ_NALOG", "RMZ_DATNALOG", "IZNOS"},
                                 {"RMZ_ID", "RMZ_DOK", "RMZ_DATDOK", "RMZ_PARTNER", "P_NAZIV", "POVEZANA", "IZNOS", "RMZ_OTAC_ID"})

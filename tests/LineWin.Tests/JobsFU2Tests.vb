@@ -303,7 +303,7 @@ Public Class JobsFU2Tests
         a.GView.ClearSelection()
         Assert.Equal(1, ZatvoriPoruke(Sub() Klik(a.btnKreiraj)))
         a.GView.SelectRow(0)
-        Klik(a.btnKreiraj)
+        Assert.Equal(0, ZatvoriPoruke(Sub() Klik(a.btnKreiraj)))
         Assert.True(a.IsDisposed OrElse Not a.Visible)
 
         ' The service invoices now list the reversal beside the advance invoice.
@@ -345,14 +345,14 @@ Public Class JobsFU2Tests
             Assert.Equal(-222.3D, CDec(p.GVStornePovezane.GetRowCellValue(0, "IZNOS")))
             Assert.Equal(0, p.GVStorneNepovezane.RowCount)
             Assert.Equal(1, ZatvoriPoruke(Sub() Klik(p.btnUp)))
-            Klik(p.btnDown)
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(p.btnDown)))
             Assert.Equal(0, p.GVStornePovezane.RowCount)
             p.Close()
 
             p = JobsKnjizenjeTests.Pokreni(Of ALAvansneFakturePovezivanje)(f, f.rpFU, f.btnFUAvansneStornoAvansne)
             Assert.Equal("Ne", CStr(p.GVAvansne.GetRowCellValue(0, "POVEZANA")))
             Assert.Equal(ids(1), CInt(p.GVStorneNepovezane.GetRowCellValue(0, "RMZ_ID")))
-            Klik(p.btnUp)
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(p.btnUp)))
             Assert.Equal(0, p.GVStorneNepovezane.RowCount)
             p.Close()
             p = JobsKnjizenjeTests.Pokreni(Of ALAvansneFakturePovezivanje)(f, f.rpFU, f.btnFUAvansneStornoAvansne)
