@@ -152,7 +152,7 @@ Partial Public Class Store
         ' The posting of invoices into the ledger, the VAT books and the VAT return (Knjizenje.vb).
         Dim knjizeno = Knjizenje(op, firma, ulaz)
         If knjizeno IsNot Nothing Then Return knjizeno
-        ' The service advance invoices to reverse and their marks (Avansne.vb).
+        ' The service advance invoices' lists, reversal marks and links (Avansne.vb).
         Dim avansne = AvansneFakture(op, firma, ulaz) : If avansne IsNot Nothing Then Return avansne
         ' The goods inquiries, worked out from the goods documents that Roba.vb keeps (Kartice.vb).
         Dim upit = RobniUpiti(op, firma, ulaz)
