@@ -12,7 +12,8 @@ Partial Public Class Store
     Private Shared ReadOnly StalnaOperacije As String() = {"PopulateGW_Stalna_Servisi", "Amortizacija_Stalna", "AmortizacijaDnevna_Stalna", "Rashod_Stalna", "Knjizi_Stalna", "BrisiNalog_Stalna", "BrisiStavku_Stalna", "PopulateGridPlociceSQL", "StalnaPlocice", "PopulateGridNaloga_Stalna", "StalnaRekapitulacija",
         "PopulateCBOGodinaSSInventura", "PopulateGRIDZagSSInventura", "PopulateGRIDStaSSInventura", "SS_INV_DajMiSljedeciBrojDokumenta", "SS_INV_DaLiInventuraSaOvimBrojemVecPostoji",
         "SS_INV_SaveZag", "SS_INV_KreirajSveStavkeZaInventuru", "SS_INV_DeleteZag", "SS_INV_DeleteSta",
-        "GK_SS_PocStanje_Byte", "Stalna_Izvjestaj5Polja", "KarticeIzvjestajBrziByte", "SS_INV_SaveSta", "SS_INV_Knjizi"}
+        "GK_SS_PocStanje_Byte", "Stalna_Izvjestaj5Polja", "KarticeIzvjestajBrziByte", "SS_INV_SaveSta", "SS_INV_Knjizi",
+        "SS_StorniranjeNaloga", "SS_Posto_PopulateGRID"}
 
     Private Shared Function SSIznos(r As DataRow, kolona As String) As Decimal
         Return If(r.Table.Columns.Contains(kolona) AndAlso Not IsDBNull(r(kolona)), CDec(r(kolona)), 0D)
@@ -27,6 +28,8 @@ Partial Public Class Store
     ''' <summary>The answer of one of StalnaOperacije; Nothing for any other operation.</summary>
     Private Function StalnaSredstva(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
         If op.Name = "VOL_PopulateGridSta" Then VolonterskeStavke(firma, ulaz) : Return Nothing
+        If op.Name = "VOL_PopulateGridZag" Then VolonterskiMjeseci(firma, ulaz) : Return Nothing
+        If op.Name = "VOL_FinNalog" Then Return VolonterskiNalog(firma, ulaz)
         If op.Contract = "ICloudSifrarnici" AndAlso {"PopulateGrid_Reversi", "Snimi_Revers", "Print_Reversi"}.Contains(op.Name) AndAlso {"5", "Stalna", ""}.Contains(Convert.ToString(ulaz("MyPosiljalac"))) Then Return SSReversi(op, firma, ulaz)
         If Not StalnaOperacije.Contains(op.Name) OrElse (op.Contract <> "ICloudGK" AndAlso Not op.Name.StartsWith("SS_INV_")) Then Return Nothing
         ' The recapitulation names its company FrimaID.
@@ -233,6 +236,7 @@ Partial Public Class Store
                     ' The orders sent (FIELD1 kind, FIELD2 number, FIELD3 date) are marked posted; with the ledger (bSaGK) each
                     ' line goes to the asset's account (the value correction's for depreciation) against its counter-account.
                     Dim gk = If(CBool(ulaz("bSaGK")), Kept(firma, "GKStavke", True), Nothing)
+                    Dim posto = If(ulaz.ContainsKey("DSPosto") AndAlso TypeOf ulaz("DSPosto") Is DataSet AndAlso CType(ulaz("DSPosto"), DataSet).Tables.Count > 0, CType(ulaz("DSPosto"), DataSet).Tables(0), Nothing)
                     Dim proknjizeno = 0
                     For Each n As DataRow In CType(ulaz("xDS"), DataSet).Tables(0).Rows
                         For Each r In linije.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("SSM_VN")) = Convert.ToString(n("FIELD1")) AndAlso Convert.ToString(x("SSM_NALOG")) = Convert.ToString(n("FIELD2")) AndAlso CDate(x("SSM_DATNALOG")).Date = CDate(n("FIELD3")).Date AndAlso Not True.Equals(x("SSM_KNJIZENO"))).ToList()
@@ -242,19 +246,65 @@ Partial Public Class Store
                             Dim g = grupa(Convert.ToString(r("SSM_SIFRA")))
                             Dim konto = If(g Is Nothing, "", Convert.ToString(g(If(Convert.ToString(r("SSM_VN")) = "AMOR", "NG_KONTOISP", "NG_KONTO"))))
                             Dim gkId = gk.Tables(0).Rows.Cast(Of DataRow)().Select(Function(x) SSIznos(x, "GKM_ID")).DefaultIfEmpty(0D).Max()
+                            ' The cost split (DSPosto: SIFRA, OBRJED, POSTO) shares the counter-account's side of an asset's line
+                            ' among the cost centres by their percentages (the last takes what rounding leaves).
+                            Dim udjeli = If(posto Is Nothing, New DataRow() {}, posto.Select("SIFRA = '" & Convert.ToString(r("SSM_SIFRA")).Replace("'", "''") & "'"))
                             For Each strana In {Tuple.Create(konto, Convert.ToString(r("SSM_PROTUKONTO")), False), Tuple.Create(Convert.ToString(r("SSM_PROTUKONTO")), konto, True)}
                                 If strana.Item1 = "" Then Continue For
-                                gkId += 1
                                 Dim dug = If(strana.Item3, SSIznos(r, "SSM_POTRAZUJE"), SSIznos(r, "SSM_DUGUJE")), pot = If(strana.Item3, SSIznos(r, "SSM_DUGUJE"), SSIznos(r, "SSM_POTRAZUJE"))
-                                Dim l = gk.Tables(0).NewRow()
-                                l("GKM_ID") = gkId : l("GKM_VN") = r("SSM_VN") : l("GKM_NALOG") = r("SSM_NALOG") : l("GKM_DATNALOG") = r("SSM_DATNALOG") : l("GKM_GODINA") = CDate(r("SSM_DATNALOG")).Year
-                                l("GKM_KONTO") = strana.Item1 : l("GKM_PROTUKONTO") = strana.Item2 : l("GKM_OPIS") = r("SSM_OPIS") : l("GKM_DOK") = r("SSM_DOK") : l("GKM_DATDOK") = r("SSM_DATDOK")
-                                l("GKM_DUGUJE") = dug : l("GKM_POTRAZUJE") = pot : l("GKM_SALDO") = dug - pot : l("GKM_KNJIZENO") = True
-                                gk.Tables(0).Rows.Add(l)
+                                Dim dijelovi = If(strana.Item3 AndAlso udjeli.Length > 0, udjeli.Select(Function(u) Tuple.Create(CObj(u("OBRJED")), SSIznos(u, "POSTO") / 100D)).ToList(), {Tuple.Create(CObj(DBNull.Value), 1D)}.ToList())
+                                Dim ostaloDug = dug, ostaloPot = pot
+                                For i = 0 To dijelovi.Count - 1
+                                    Dim dioDug = If(i = dijelovi.Count - 1, ostaloDug, Math.Round(dug * dijelovi(i).Item2, 2)), dioPot = If(i = dijelovi.Count - 1, ostaloPot, Math.Round(pot * dijelovi(i).Item2, 2))
+                                    ostaloDug -= dioDug : ostaloPot -= dioPot
+                                    gkId += 1
+                                    Dim l = gk.Tables(0).NewRow()
+                                    l("GKM_ID") = gkId : l("GKM_VN") = r("SSM_VN") : l("GKM_NALOG") = r("SSM_NALOG") : l("GKM_DATNALOG") = r("SSM_DATNALOG") : l("GKM_GODINA") = CDate(r("SSM_DATNALOG")).Year
+                                    l("GKM_KONTO") = strana.Item1 : l("GKM_PROTUKONTO") = strana.Item2 : l("GKM_OPIS") = r("SSM_OPIS") : l("GKM_DOK") = r("SSM_DOK") : l("GKM_DATDOK") = r("SSM_DATDOK")
+                                    l("GKM_OBRJED") = dijelovi(i).Item1
+                                    l("GKM_DUGUJE") = dioDug : l("GKM_POTRAZUJE") = dioPot : l("GKM_SALDO") = dioDug - dioPot : l("GKM_KNJIZENO") = True
+                                    gk.Tables(0).Rows.Add(l)
+                                Next
                             Next
                         Next
                     Next
                     Return New Dictionary(Of String, Object) From {{"", proknjizeno > 0}, {"sMessage", ""}}
+                Case "SS_StorniranjeNaloga"
+                    ' The reversal of an order (kind, number, its date's year): a new unposted order of the kind, the next
+                    ' number of the year, of the same date, with each line's amounts negated (red reversal). Gives "" or why not.
+                    Dim datNalog = CDate(ulaz("DatNalog")).Date
+                    Dim izvor = linije.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("SSM_VN")) = Convert.ToString(ulaz("VN")) AndAlso Convert.ToString(x("SSM_NALOG")) = Convert.ToString(ulaz("Nalog")) AndAlso CDate(x("SSM_DATNALOG")).Year = datNalog.Year).ToList()
+                    If izvor.Count = 0 Then Return New Dictionary(Of String, Object) From {{"", "ERROR: no order " & Convert.ToString(ulaz("VN")) & "-" & Convert.ToString(ulaz("Nalog"))}}
+                    Dim nalog = (linije.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("SSM_VN")) = Convert.ToString(ulaz("VN")) AndAlso CDate(x("SSM_DATNALOG")).Year = datNalog.Year).Select(Function(x) CInt(Val(x("SSM_NALOG")))).DefaultIfEmpty(0).Max() + 1).ToString("000000")
+                    Dim id = linije.Rows.Cast(Of DataRow)().Select(Function(x) SSIznos(x, "SSM_ID")).DefaultIfEmpty(0D).Max()
+                    For Each r In izvor
+                        id += 1
+                        Dim n = linije.NewRow()
+                        n.ItemArray = r.ItemArray
+                        n("SSM_ID") = id : n("SSM_NALOG") = nalog : n("SSM_KNJIZENO") = False
+                        n("SSM_DUGUJE") = -SSIznos(r, "SSM_DUGUJE") : n("SSM_POTRAZUJE") = -SSIznos(r, "SSM_POTRAZUJE") : n("SSM_SALDO") = -SSIznos(r, "SSM_DUGUJE") + SSIznos(r, "SSM_POTRAZUJE")
+                        linije.Rows.Add(n)
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", ""}}
+                Case "SS_Posto_PopulateGRID"
+                    ' The cost split of an order: each of its assets against each cost centre, 100 % on the asset's own
+                    ' (its only one when no cost centres are kept), 0 on the others.
+                    Dim datNalog = CDate(ulaz("DatNalog")).Date
+                    Dim jedinice = SSRedovi(firma, "ObrJed")
+                    Dim t As New DataTable("Posto")
+                    t.Columns.Add("SIFRA") : t.Columns.Add("NAZIV") : t.Columns.Add("OBRJED") : t.Columns.Add("POSTO", GetType(Decimal))
+                    For Each sifra In linije.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("SSM_VN")) = Convert.ToString(ulaz("VN")) AndAlso Convert.ToString(x("SSM_NALOG")) = Convert.ToString(ulaz("Nalog")) AndAlso CDate(x("SSM_DATNALOG")).Year = datNalog.Year).Select(Function(x) Convert.ToString(x("SSM_SIFRA"))).Distinct()
+                        Dim s = sredstva.FirstOrDefault(Function(x) Convert.ToString(x("SS_SIFRA")) = sifra)
+                        Dim njegova = If(s Is Nothing, "", Convert.ToString(s("SS_OBRJED")))
+                        Dim naziv = If(s Is Nothing, "", Convert.ToString(s("SS_NAZIV")))
+                        If jedinice.Length = 0 Then t.Rows.Add(sifra, naziv, njegova, 100D)
+                        For Each j In jedinice
+                            t.Rows.Add(sifra, naziv, Convert.ToString(j("OJ_ID")), If(Convert.ToString(j("OJ_ID")) = njegova, 100D, 0D))
+                        Next
+                    Next
+                    Dim odgovor As New DataSet("Posto")
+                    odgovor.Tables.Add(t)
+                    Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
                 Case "BrisiNalog_Stalna"
                     ' An order's unposted lines (kind, number and the year of its date).
                     Dim brisati = linije.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("SSM_VN")) = Convert.ToString(ulaz("VN")) AndAlso Convert.ToString(x("SSM_NALOG")) = Convert.ToString(ulaz("Nalog")) AndAlso CDate(x("SSM_DATNALOG")).Year = CInt(ulaz("Godina")) AndAlso Not True.Equals(x("SSM_KNJIZENO"))).ToList()
@@ -466,6 +516,63 @@ Partial Public Class Store
                     odgovor.Tables.Add(t)
                     Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
             End Select
+        End SyncLock
+    End Function
+
+    ''' <summary>
+    ''' The volunteers' headers' month names (MJESEC, VOL_PopulateGridZag): each kept header's month (VZ_MJESEC 801-812)
+    ''' named in the language sent (Jezik: Bosanski, Hrvatski, SrpskiSCG, English), set before the kept family answers the read.
+    ''' </summary>
+    Private Sub VolonterskiMjeseci(firma As String, ulaz As Dictionary(Of String, Object))
+        Dim kultura = Globalization.CultureInfo.InvariantCulture
+        Dim imena As New Dictionary(Of String, String) From {{"Bosanski", "bs-Latn-BA"}, {"Hrvatski", "hr-HR"}, {"SrpskiSCG", "sr-Latn-RS"}, {"English", "en-US"}}
+        Try
+            If imena.ContainsKey(Convert.ToString(ulaz("Jezik"))) Then kultura = New Globalization.CultureInfo(imena(Convert.ToString(ulaz("Jezik"))))
+        Catch ex As Globalization.CultureNotFoundException
+        End Try
+        SyncLock _lock
+            For Each z In SSRedovi(firma, "VOLZag")
+                Dim mjesec = CInt(Val(Convert.ToString(z("VZ_MJESEC")))) - 800
+                If mjesec < 1 OrElse mjesec > 12 Then Continue For
+                Dim naziv = kultura.DateTimeFormat.GetMonthName(mjesec)
+                z("MJESEC") = Char.ToUpper(naziv(0), kultura) & naziv.Substring(1)
+            Next
+        End SyncLock
+    End Sub
+
+    ''' <summary>
+    ''' The volunteers' ledger order (VOL_FinNalog): the header's items (family VOLSta) make an unposted order of the kind
+    ''' sent (next number of the year in GKStavke) dated Datnalog; for each worker and each of pension (VS_PIO_IZNOS),
+    ''' unemployment (VS_NEZ_IZNOS), meal (VS_TO_IZNOS) and transport (VS_PR_IZNOS) with an amount, its cost account
+    ''' (VZ_TR_*) is debited and its obligation account (VZ_OB_*) credited, the worker as partner.
+    ''' </summary>
+    Private Function VolonterskiNalog(firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        SyncLock _lock
+            Dim zagId = CInt(ulaz("ZagID"))
+            Dim zag = SSRedovi(firma, "VOLZag").FirstOrDefault(Function(x) Convert.ToString(x("VZ_ID")) = CStr(zagId))
+            Dim stavke = SSRedovi(firma, "VOLSta").Where(Function(x) Convert.ToString(x("VZ_ID")) = CStr(zagId)).ToList()
+            If zag Is Nothing OrElse stavke.Count = 0 Then Return New Dictionary(Of String, Object) From {{"sMessage", "ERROR: no items of the volunteers' calculation " & zagId}}
+            Dim gk = Kept(firma, "GKStavke", True).Tables(0)
+            Dim vn = Convert.ToString(ulaz("VN")), datum = CDate(ulaz("Datnalog")).Date
+            Dim nalog = (gk.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("GKM_VN")) = vn AndAlso Not IsDBNull(x("GKM_DATNALOG")) AndAlso CDate(x("GKM_DATNALOG")).Year = datum.Year).Select(Function(x) CInt(Val(x("GKM_NALOG")))).DefaultIfEmpty(0).Max() + 1).ToString("000000")
+            Dim id = gk.Rows.Cast(Of DataRow)().Select(Function(x) SSIznos(x, "GKM_ID")).DefaultIfEmpty(0D).Max()
+            For Each st In stavke
+                For Each vrsta In {({"VS_PIO_IZNOS", "PIO"}), ({"VS_NEZ_IZNOS", "NEZ"}), ({"VS_TO_IZNOS", "TO"}), ({"VS_PR_IZNOS", "PR"})}
+                    Dim iznos = SSIznos(st, vrsta(0))
+                    If iznos = 0 Then Continue For
+                    Dim trosak = Convert.ToString(zag("VZ_TR_" & vrsta(1))), obaveza = Convert.ToString(zag("VZ_OB_" & vrsta(1)))
+                    For Each strana In {Tuple.Create(trosak, obaveza, iznos, 0D), Tuple.Create(obaveza, trosak, 0D, iznos)}
+                        id += 1
+                        Dim l = gk.NewRow()
+                        l("GKM_ID") = id : l("GKM_VN") = vn : l("GKM_NALOG") = nalog : l("GKM_DATNALOG") = datum : l("GKM_GODINA") = datum.Year
+                        l("GKM_KONTO") = strana.Item1 : l("GKM_PROTUKONTO") = strana.Item2 : l("GKM_PARTNER") = st("VS_RADNIKID")
+                        l("GKM_OPIS") = "Volonteri " & (CInt(Val(Convert.ToString(zag("VZ_MJESEC")))) - 800) & "/" & Convert.ToString(zag("VZ_GODINA")) : l("GKM_DOK") = CStr(zagId) : l("GKM_DATDOK") = datum
+                        l("GKM_DUGUJE") = strana.Item3 : l("GKM_POTRAZUJE") = strana.Item4 : l("GKM_SALDO") = strana.Item3 - strana.Item4 : l("GKM_KNJIZENO") = False
+                        gk.Rows.Add(l)
+                    Next
+                Next
+            Next
+            Return New Dictionary(Of String, Object) From {{"sMessage", ""}}
         End SyncLock
     End Function
 

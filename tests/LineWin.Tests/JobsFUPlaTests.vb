@@ -172,7 +172,7 @@ Public Class JobsFUPlaTests
     End Sub
 
     ''' <summary>A worker saved through the partner list's own service-client save, and a cost centre through its screen (SIF page), both read back into the caches.</summary>
-    Private Shared Sub NapraviRadnikaIObrJed(ByVal f As MainForm, ByVal sifra As String, ByVal naziv As String, ByVal oj As String, ByVal ojNaziv As String)
+    Friend Shared Sub NapraviRadnikaIObrJed(ByVal f As MainForm, ByVal sifra As String, ByVal naziv As String, ByVal oj As String, ByVal ojNaziv As String)
         NapraviPartnera(sifra, naziv, 256)
         classObrJed.QueueObrJed(1)
         Dim o = Pokreni(Of ObrJedForm)(f, f.rpSIF, f.SIFObracunskeJedinice)

@@ -21,12 +21,12 @@ Public Class JobsStalnaTests
     End Sub
 
     ''' <summary>Runs a form's Load, which a shown main window's MDI child gets (the test's main window stays hidden).</summary>
-    Private Shared Function Ucitaj(Of T As Form)(ByVal forma As T) As T
+    Friend Shared Function Ucitaj(Of T As Form)(ByVal forma As T) As T
         GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(forma, New Object() {EventArgs.Empty})
         Return forma
     End Function
 
-    Private Shared Function Pokreni(Of T As Form)(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As T
+    Friend Shared Function Pokreni(Of T As Form)(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As T
         Return Ucitaj(Otvori(Of T)(f, strana, komanda))
     End Function
 
@@ -35,17 +35,17 @@ Public Class JobsStalnaTests
     End Sub
 
     ''' <summary>A bar command as a person presses it (the stand-in bar item raises its ItemClick).</summary>
-    Private Shared Sub KlikStavke(ByVal item As DevExpress.XtraBars.BarItem)
+    Friend Shared Sub KlikStavke(ByVal item As DevExpress.XtraBars.BarItem)
         GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, New Object() {Nothing})
     End Sub
 
     ''' <summary>A key pressed in a grid view.</summary>
-    Private Shared Sub Tipka(ByVal view As DevExpress.XtraGrid.Views.Base.BaseView, ByVal k As Keys)
+    Friend Shared Sub Tipka(ByVal view As DevExpress.XtraGrid.Views.Base.BaseView, ByVal k As Keys)
         GetType(DevExpress.XtraGrid.Views.Base.BaseView).GetMethod("OnHostKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.FlattenHierarchy).Invoke(view, New Object() {New KeyEventArgs(k)})
     End Sub
 
     ''' <summary>Runs the call; each modal window it opens is answered with the given button (a KnjizenjeGKForm is handed to the action) and counted.</summary>
-    Private Shared Function Odgovori(ByVal odgovor As DialogResult, ByVal poziv As Action, Optional ByVal radnja As Action(Of KnjizenjeGKForm) = Nothing) As Integer
+    Friend Shared Function Odgovori(ByVal odgovor As DialogResult, ByVal poziv As Action, Optional ByVal radnja As Action(Of KnjizenjeGKForm) = Nothing) As Integer
         Dim broj As Integer = 0
         Dim odgovoreni As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
         Using t As New Timer With {.Interval = 100}
@@ -94,7 +94,7 @@ Public Class JobsStalnaTests
     ''' The group and assets (Sredstva), then the purchase order 40-000001 (100 debit 1200, 101 debit 600) through the
     ''' journal's own entry screen. Gives the journal, open.
     ''' </summary>
-    Private Shared Function Nabavka(ByVal f As MainForm) As SSDnevniForm
+    Friend Shared Function Nabavka(ByVal f As MainForm) As SSDnevniForm
         Sredstva()
         classVrsteNaloga.QueueVrsteNaloga(1)
         If classVrsteNaloga.cacheVrsteNaloga.Select("VN = '40'").Length = 0 Then
@@ -123,7 +123,7 @@ Public Class JobsStalnaTests
     End Function
 
     ''' <summary>The order of the tree whose kind is given, focused; its lines (debit or credit) by asset code.</summary>
-    Private Shared Function Nalog(ByVal d As SSDnevniForm, ByVal vn As String, ByVal kolona As Object) As Dictionary(Of String, Decimal)
+    Friend Shared Function Nalog(ByVal d As SSDnevniForm, ByVal vn As String, ByVal kolona As Object) As Dictionary(Of String, Decimal)
         Dim red = d.GViewTree.LocateByValue(0, d.collSSM_VN, vn)
         Assert.True(red >= 0, vn)
         d.GViewTree.ClearSelection()
@@ -134,7 +134,7 @@ Public Class JobsStalnaTests
     End Function
 
     ''' <summary>Opens the service job (depreciation or write-off) from the journal's bar, ticks the assets given and accepts.</summary>
-    Private Shared Function Servis(ByVal f As MainForm, ByVal d As SSDnevniForm, ByVal komanda As DevExpress.XtraBars.BarItem, ByVal sifre As String(), ByVal odDat As Date?, ByVal doDat As Date) As Integer
+    Friend Shared Function Servis(ByVal f As MainForm, ByVal d As SSDnevniForm, ByVal komanda As DevExpress.XtraBars.BarItem, ByVal sifre As String(), ByVal odDat As Date?, ByVal doDat As Date) As Integer
         KlikStavke(komanda)
         Dim s = Ucitaj(f.MdiChildren.OfType(Of StalnaServisiForm)().Single())
         Dim izbor = CType(GetType(StalnaServisiForm).GetField("selektiranO", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(s), GridCheckMarkSelection)
@@ -341,7 +341,7 @@ Public Class JobsStalnaTests
     End Sub
 
     ''' <summary>A worker (partner type 256) saved through the partner list's own service-client save and read back into the cache.</summary>
-    Private Shared Sub Radnik(ByVal sifra As String, ByVal naziv As String)
+    Friend Shared Sub Radnik(ByVal sifra As String, ByVal naziv As String)
         classPartneri.QueuePartneri(1)
         Dim p = classPartneri.cachePartneri.NewRow
         p("P_SIFRA") = sifra : p("P_NAZIV") = naziv : p("P_TIP") = 256 : p("P_Aktivno") = 1
@@ -354,7 +354,7 @@ Public Class JobsStalnaTests
     End Sub
 
     ''' <summary>The volunteers' screen, loaded, with the items of the header of the month shown.</summary>
-    Private Shared Function Volonteri(ByVal f As MainForm, ByVal mjesec As Integer) As VolonteriForm
+    Friend Shared Function Volonteri(ByVal f As MainForm, ByVal mjesec As Integer) As VolonteriForm
         Dim v = Pokreni(Of VolonteriForm)(f, f.rpPLACE, f.btnVOLObracun)
         v.GVZag.FocusedRowHandle = v.GVZag.LocateByValue(0, v.colVZ_MJESEC, mjesec)
         Return v

@@ -382,14 +382,15 @@ Namespace DevExpress.XtraPivotGrid
             For Each rk In SortKeys(rowKeys.Values, _rowFields)
                 CellRows.Add(New CellRow With {.Key = rk})
             Next
-            If _rowFields.Count > 0 AndAlso OptionsView.ShowColumnGrandTotals Then CellRows.Add(New CellRow With {.IsTotal = True})
+            ' The row grand total is the bottom row (ShowRowGrandTotals), the column grand total the rightmost column (ShowColumnGrandTotals).
+            If _rowFields.Count > 0 AndAlso OptionsView.ShowRowGrandTotals Then CellRows.Add(New CellRow With {.IsTotal = True})
             Dim dfs = If(_dataFields.Count > 0, _dataFields, New List(Of PivotGridField) From {Nothing})
             For Each ck In SortKeys(colKeys.Values, _colFields)
                 For Each df In dfs
                     CellColumns.Add(New CellColumn With {.Key = ck, .DataField = df})
                 Next
             Next
-            If _colFields.Count > 0 AndAlso OptionsView.ShowRowGrandTotals Then
+            If _colFields.Count > 0 AndAlso OptionsView.ShowColumnGrandTotals Then
                 For Each df In dfs
                     CellColumns.Add(New CellColumn With {.IsTotal = True, .DataField = df})
                 Next
