@@ -13,7 +13,7 @@ Partial Public Class Store
         "PopulateCBOGodinaSSInventura", "PopulateGRIDZagSSInventura", "PopulateGRIDStaSSInventura", "SS_INV_DajMiSljedeciBrojDokumenta", "SS_INV_DaLiInventuraSaOvimBrojemVecPostoji",
         "SS_INV_SaveZag", "SS_INV_KreirajSveStavkeZaInventuru", "SS_INV_DeleteZag", "SS_INV_DeleteSta",
         "GK_SS_PocStanje_Byte", "Stalna_Izvjestaj5Polja", "KarticeIzvjestajBrziByte", "SS_INV_SaveSta", "SS_INV_Knjizi",
-        "SS_StorniranjeNaloga", "SS_Posto_PopulateGRID"}
+        "SS_StorniranjeNaloga", "SS_Posto_PopulateGRID", "SSMaster_ImportExcel_Novi"}
 
     Private Shared Function SSIznos(r As DataRow, kolona As String) As Decimal
         Return If(r.Table.Columns.Contains(kolona) AndAlso Not IsDBNull(r(kolona)), CDec(r(kolona)), 0D)
@@ -31,7 +31,7 @@ Partial Public Class Store
         If op.Name = "VOL_PopulateGridZag" Then VolonterskiMjeseci(firma, ulaz) : Return Nothing
         If op.Name = "VOL_FinNalog" Then Return VolonterskiNalog(firma, ulaz)
         If op.Contract = "ICloudSifrarnici" AndAlso {"PopulateGrid_Reversi", "Snimi_Revers", "Print_Reversi"}.Contains(op.Name) AndAlso {"5", "Stalna", ""}.Contains(Convert.ToString(ulaz("MyPosiljalac"))) Then Return SSReversi(op, firma, ulaz)
-        If Not StalnaOperacije.Contains(op.Name) OrElse (op.Contract <> "ICloudGK" AndAlso Not op.Name.StartsWith("SS_INV_")) Then Return Nothing
+        If Not StalnaOperacije.Contains(op.Name) OrElse (op.Contract <> "ICloudGK" AndAlso Not op.Name.StartsWith("SS_INV_") AndAlso op.Name <> "SSMaster_ImportExcel_Novi") Then Return Nothing
         ' The recapitulation names its company FrimaID.
         If ulaz.ContainsKey("FrimaID") Then firma = Convert.ToString(ulaz("FrimaID"))
         SyncLock _lock
@@ -284,6 +284,25 @@ Partial Public Class Store
                         n("SSM_ID") = id : n("SSM_NALOG") = nalog : n("SSM_KNJIZENO") = False
                         n("SSM_DUGUJE") = -SSIznos(r, "SSM_DUGUJE") : n("SSM_POTRAZUJE") = -SSIznos(r, "SSM_POTRAZUJE") : n("SSM_SALDO") = -SSIznos(r, "SSM_DUGUJE") + SSIznos(r, "SSM_POTRAZUJE")
                         linije.Rows.Add(n)
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", ""}}
+                Case "SSMaster_ImportExcel_Novi"
+                    ' The journal's lines from a sheet (the columns SSM_SIFRA, SSM_VN, SSM_NALOG, SSM_DATNALOG, SSM_DOK, SSM_DATDOK,
+                    ' SSM_DUGUJE, SSM_POTRAZUJE, SSM_OPIS the screen checks): each a new unposted line of its order. Gives "" or why not.
+                    If stavke Is Nothing Then
+                        Dim sacuvane = Kept(firma, "SSStavke", True)
+                        If sacuvane.Tables.Count = 0 Then sacuvane.Tables.Add(linije) Else linije = sacuvane.Tables(0)
+                    End If
+                    Dim id = linije.Rows.Cast(Of DataRow)().Select(Function(x) SSIznos(x, "SSM_ID")).DefaultIfEmpty(0D).Max()
+                    For Each u As DataRow In CType(ulaz("DS"), DataSet).Tables(0).Rows
+                        If Not IsDate(u("SSM_DATNALOG")) OrElse Not IsDate(u("SSM_DATDOK")) Then Return New Dictionary(Of String, Object) From {{"", "ERROR: no date in the line of " & Convert.ToString(u("SSM_SIFRA"))}}
+                        id += 1
+                        Dim dug = CDec(Val(Convert.ToString(u("SSM_DUGUJE")))), pot = CDec(Val(Convert.ToString(u("SSM_POTRAZUJE"))))
+                        Dim r = linije.NewRow()
+                        r("SSM_ID") = id : r("SSM_VN") = Convert.ToString(u("SSM_VN")) : r("SSM_NALOG") = Convert.ToString(u("SSM_NALOG")) : r("SSM_DATNALOG") = CDate(u("SSM_DATNALOG")).Date
+                        r("SSM_GODINA") = CDate(u("SSM_DATNALOG")).Year : r("SSM_SIFRA") = Convert.ToString(u("SSM_SIFRA")) : r("SSM_DOK") = Convert.ToString(u("SSM_DOK")) : r("SSM_DATDOK") = CDate(u("SSM_DATDOK")).Date
+                        r("SSM_OPIS") = Convert.ToString(u("SSM_OPIS")) : r("SSM_DUGUJE") = dug : r("SSM_POTRAZUJE") = pot : r("SSM_SALDO") = dug - pot : r("SSM_KNJIZENO") = False
+                        linije.Rows.Add(r)
                     Next
                     Return New Dictionary(Of String, Object) From {{"", ""}}
                 Case "SS_Posto_PopulateGRID"

@@ -192,4 +192,38 @@ Public Class JobsStalna3Tests
         Assert.Equal({"W1", "W2"}, gk.Select(Function(r) CStr(r("GKM_PARTNER"))).Distinct().OrderBy(Function(x) x))
     End Sub
 
+    <Fact>
+    Public Sub ExcelImportAddsTheSheetsLinesAndRefusesAnUnknownAsset()
+        Using f As New MainForm
+            Dim d = JobsStalnaTests.Nabavka(f)
+            ' The sheet: the columns the screen checks, a line per asset of the order 40-000002.
+            Dim list = Function(sifre As String()) As DataTable
+                           Dim t As New DataTable("List")
+                           For Each k In {"SSM_SIFRA", "SSM_VN", "SSM_NALOG", "SSM_DATNALOG", "SSM_DOK", "SSM_DATDOK", "SSM_DUGUJE", "SSM_POTRAZUJE", "SSM_OPIS"}
+                               t.Columns.Add(k)
+                           Next
+                           For i = 0 To sifre.Length - 1
+                               t.Rows.Add(sifre(i), "40", "000002", New Date(Today.Year, 2, 1).ToShortDateString(), "UF-20", New Date(Today.Year, 2, 1).ToShortDateString(), CStr(100 * (i + 1)), "0", "Dokup")
+                           Next
+                           Return t
+                       End Function
+            Dim uvezi = Function(sifre As String()) Dijalog(Of RMUpitnaImportExcel)(Sub() d.cboOpcije.EditValue = CShort(7),
+                                                                                       Sub(u)
+                                                                                           Dim sheet = u.RennovelExcel.Document.Worksheets.ActiveWorksheet
+                                                                                           sheet.Import(list(sifre), True, 0, 0)
+                                                                                           sheet.Selection = sheet.GetDataRange()
+                                                                                           Klik(u.btnSnimi)
+                                                                                       End Sub)
+            ' The mistake: an asset the list does not know; nothing is imported.
+            Assert.Equal(1, uvezi({"100", "999"}))
+            Assert.Equal(1, d.GViewTree.RowCount)
+            Assert.Equal(0, uvezi({"100", "101"}))
+            Assert.True(SacekajDok(Function() d.GViewTree.RowCount = 2))
+            d.GViewTree.FocusedRowHandle = d.GViewTree.LocateByValue(0, d.collSSM_NALOG, "000002")
+            d.PopulateGrid()
+            Assert.Equal({Tuple.Create("100", 100D, 0D), Tuple.Create("101", 200D, 0D)}, Redovi(d))
+            d.Close()
+        End Using
+    End Sub
+
 End Class
