@@ -13,7 +13,7 @@ Partial Public Class Store
         "PopulateCBOGodinaSSInventura", "PopulateGRIDZagSSInventura", "PopulateGRIDStaSSInventura", "SS_INV_DajMiSljedeciBrojDokumenta", "SS_INV_DaLiInventuraSaOvimBrojemVecPostoji",
         "SS_INV_SaveZag", "SS_INV_KreirajSveStavkeZaInventuru", "SS_INV_DeleteZag", "SS_INV_DeleteSta",
         "GK_SS_PocStanje_Byte", "Stalna_Izvjestaj5Polja", "KarticeIzvjestajBrziByte", "SS_INV_SaveSta", "SS_INV_Knjizi",
-        "SS_StorniranjeNaloga", "SS_Posto_PopulateGRID", "SSMaster_ImportExcel_Novi"}
+        "SS_StorniranjeNaloga", "SS_Posto_PopulateGRID", "SSMaster_ImportExcel_Novi", "SS_INV_XLSImport"}
 
     Private Shared Function SSIznos(r As DataRow, kolona As String) As Decimal
         Return If(r.Table.Columns.Contains(kolona) AndAlso Not IsDBNull(r(kolona)), CDec(r(kolona)), 0D)
@@ -74,7 +74,7 @@ Partial Public Class Store
                     Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
                 Case "PopulateCBOGodinaSSInventura", "PopulateGRIDZagSSInventura", "PopulateGRIDStaSSInventura", "SS_INV_DajMiSljedeciBrojDokumenta",
                      "SS_INV_DaLiInventuraSaOvimBrojemVecPostoji", "SS_INV_SaveZag", "SS_INV_KreirajSveStavkeZaInventuru", "SS_INV_DeleteZag", "SS_INV_DeleteSta",
-                     "SS_INV_SaveSta", "SS_INV_Knjizi"
+                     "SS_INV_SaveSta", "SS_INV_Knjizi", "SS_INV_XLSImport"
                     Return Inventura(op, firma, ulaz, sredstva, linije)
                 Case "StalnaRekapitulacija"
                     ' Each asset's posted lines by document date (isDatNalog 1: by order date): before the period (POC), in it
@@ -445,6 +445,27 @@ Partial Public Class Store
                 Next
                 z("IZ_KNJIZENO") = True
                 Return New Dictionary(Of String, Object) From {{"", If(linije.Select("SSM_VN = 'RASS' AND SSM_NALOG = '" & nalog & "'").Length = 0, "", nalog)}}
+            Case "SS_INV_XLSImport"
+                ' A header's items from a sheet (IS_SIFRA, IS_STATUS, IS_NAPOMENA, IS_OBRJED, IS_RASHOD): with deleting
+                ' (SaBrisanjem) the header's items are replaced, without it an asset's item is updated or added. Gives "" or
+                ' why not (an asset the list does not know: nothing is taken).
+                Dim zagId = CInt(ulaz("ZagID"))
+                Dim redovi = CType(ulaz("DS"), DataSet).Tables(0).Rows.Cast(Of DataRow)().ToList()
+                Dim nepoznata = redovi.Select(Function(u) Convert.ToString(u("IS_SIFRA")).Trim()).FirstOrDefault(Function(x) Not sredstva.Any(Function(a) Convert.ToString(a("SS_SIFRA")) = x))
+                If nepoznata IsNot Nothing Then Return New Dictionary(Of String, Object) From {{"", "ERROR: no asset " & nepoznata}}
+                If CBool(ulaz("SaBrisanjem")) Then
+                    For Each r In sta.Rows.Cast(Of DataRow)().Where(Function(x) CInt(x("IZ_ID")) = zagId).ToList()
+                        sta.Rows.Remove(r)
+                    Next
+                End If
+                For Each u In redovi
+                    Dim sifra = Convert.ToString(u("IS_SIFRA")).Trim()
+                    Dim r = sta.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) CInt(x("IZ_ID")) = zagId AndAlso Convert.ToString(x("IS_SIFRA")) = sifra)
+                    If r Is Nothing Then r = sta.Rows.Add(sta.Rows.Cast(Of DataRow)().Select(Function(x) CInt(x("IS_ID"))).DefaultIfEmpty(0).Max() + 1, zagId, sifra)
+                    r("IS_STATUS") = CShort(Val(Convert.ToString(u("IS_STATUS")))) : r("IS_NAPOMENA") = Convert.ToString(u("IS_NAPOMENA"))
+                    r("IS_OBRJED") = Convert.ToString(u("IS_OBRJED")) : r("IS_RASHOD") = CShort(Val(Convert.ToString(u("IS_RASHOD"))))
+                Next
+                Return New Dictionary(Of String, Object) From {{"", ""}}
             Case "SS_INV_DeleteZag"
                 For Each r In sta.Rows.Cast(Of DataRow)().Where(Function(x) CInt(x("IZ_ID")) = CInt(ulaz("ZagID"))).Concat(zag.Rows.Cast(Of DataRow)().Where(Function(x) CInt(x("IZ_ID")) = CInt(ulaz("ZagID")))).ToList()
                     r.Table.Rows.Remove(r)

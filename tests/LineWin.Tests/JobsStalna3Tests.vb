@@ -226,4 +226,42 @@ Public Class JobsStalna3Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub InventoryItemsAreImportedFromASheetAndAMissingColumnIsNamed()
+        Using f As New MainForm
+            JobsStalnaTests.Nabavka(f).Close()
+            ' The header INV-1, its items made for both assets.
+            Dim inv = JobsStalnaTests.Pokreni(Of SSInventura)(f, f.rpSiS, f.SSInvetura)
+            Klik(inv.btnNovoZaglavlje)
+            Dim zag = Application.OpenForms.OfType(Of SSInventuraZag)().Single()
+            Assert.True(SacekajDok(Function() zag.txtBroj.Text <> ""))
+            zag.txtBroj.Text = "INV-1"
+            Assert.Equal(0, JobsStalnaTests.Odgovori(DialogResult.OK, Sub() Klik(zag.btnSnimi)))
+            Assert.True(SacekajDok(Function() inv.GVZag.RowCount = 1 AndAlso inv.GVSta.RowCount = 2))
+            Dim uvezi = Function(kolone As String(), redovi As String()()) Dijalog(Of RMUpitnaImportExcel)(Sub() JobsStalnaTests.KlikStavke(inv.btnImportExcel),
+                                                                                                             Sub(u)
+                                                                                                                 Dim t As New DataTable("List")
+                                                                                                                 For Each k In kolone
+                                                                                                                     t.Columns.Add(k)
+                                                                                                                 Next
+                                                                                                                 For Each r In redovi
+                                                                                                                     t.Rows.Add(r)
+                                                                                                                 Next
+                                                                                                                 Dim sheet = u.RennovelExcel.Document.Worksheets.ActiveWorksheet
+                                                                                                                 sheet.Import(t, True, 0, 0)
+                                                                                                                 sheet.Selection = sheet.GetDataRange()
+                                                                                                                 Klik(u.btnSnimi)
+                                                                                                             End Sub)
+            ' The mistake: the sheet without IS_RASHOD.
+            Assert.Equal(1, uvezi({"IS_SIFRA", "IS_STATUS", "IS_NAPOMENA", "IS_OBRJED"}, {({"101", "2", "Ostecen", ""})}))
+            ' Without deleting: the printer proposed for write-off, the laptop checked.
+            Assert.Equal(0, uvezi({"IS_SIFRA", "IS_STATUS", "IS_NAPOMENA", "IS_OBRJED", "IS_RASHOD"}, {({"101", "2", "Ostecen", "", "1"}), ({"100", "1", "U redu", "", "0"})}))
+            Assert.True(SacekajDok(Function() inv.GVSta.RowCount = 2 AndAlso CStr(inv.GVSta.GetRowCellValue(inv.GVSta.LocateByValue(0, inv.colIS_SIFRA, "101"), inv.colIS_NAPOMENA)) = "Ostecen"))
+            Dim stanje = Function(sifra As String) {inv.colIS_STATUS, inv.colIS_RASHOD}.Select(Function(c) CInt(inv.GVSta.GetRowCellValue(inv.GVSta.LocateByValue(0, inv.colIS_SIFRA, sifra), c))).ToArray()
+            Assert.Equal({2, 1}, stanje("101"))
+            Assert.Equal({1, 0}, stanje("100"))
+            inv.Close()
+        End Using
+    End Sub
+
 End Class
