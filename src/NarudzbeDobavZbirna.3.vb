@@ -198,9 +198,9 @@ Partial Public Class NarudzbeDobavZbirna
     End Sub
     ''' <summary>
     ''' A missing dataset or a missing Nabavka table clears the grid instead of keeping another
-    ''' article's history.
+    ''' article's history. Public: classServisiRM calls it late-bound (a Friend member is not found so).
     ''' </summary>
-    Friend Sub PopulateGridova_Nabavke_Cjenovnik_Callback(ByVal xDS As DataSet, ByVal sMsg As String)
+    Public Sub PopulateGridova_Nabavke_Cjenovnik_Callback(ByVal xDS As DataSet, ByVal sMsg As String)
         If xDS IsNot Nothing Then
             If xDS.Tables.Contains("Nabavka") Then
                 GCNabavka.DataSource = xDS.Tables("Nabavka")

@@ -145,7 +145,7 @@ Public Class JobsDokumenti2Tests
         Return nar
     End Function
 
-    Private Shared Sub KlikStavke(ByVal item As DevExpress.XtraBars.BarItem)
+    Friend Shared Sub KlikStavke(ByVal item As DevExpress.XtraBars.BarItem)
         GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, New Object() {Nothing})
     End Sub
 

@@ -26,7 +26,7 @@ Public Class JobsNarudzbeTests
     ' What the orders start from and the program has no save of (SkladForm only lists the warehouses): a
     ' wholesale (1), a retail (2) and a production (3) warehouse with the signed-in user's right on each, the
     ' company's record (its currency), the tariff and a unit; written as the server's seed (rows only).
-    Private Shared Function Podaci() As String
+    Friend Shared Function Podaci() As String
         Dim folder = Path.Combine(Path.GetTempPath(), "JobsNarudzbe_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         Dim pisi = Sub(porodica As String, tabela As String, kolone As String(), redovi As Object()())
@@ -56,7 +56,7 @@ Public Class JobsNarudzbeTests
     End Function
 
     ' The buyer, the buyers' account and the two articles, saved through the program's own code-list saves.
-    Private Shared Sub Sifre()
+    Friend Shared Sub Sifre()
         OsvjeziMojaFirma(gFirmaGUID)
         classSklad.QueueSklad(1)
         classSklad.QueueSkladUserRights(1)
@@ -93,13 +93,13 @@ Public Class JobsNarudzbeTests
     End Sub
 
     ' The screen's Load as Windows Forms raises it when the (here hidden) main window shows its MDI child.
-    Private Shared Sub Ucitana(ByVal forma As Form)
+    Friend Shared Sub Ucitana(ByVal forma As Form)
         GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(forma, New Object() {EventArgs.Empty})
         Sacekaj(5)
     End Sub
 
     ' A field as a person fills it: the text, then leaving the field (Validating, Validated).
-    Private Shared Function Unesi(ByVal polje As Control, ByVal tekst As String) As Boolean
+    Friend Shared Function Unesi(ByVal polje As Control, ByVal tekst As String) As Boolean
         polje.Text = tekst
         Dim e As New CancelEventArgs()
         GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(polje, New Object() {e})
@@ -108,7 +108,7 @@ Public Class JobsNarudzbeTests
     End Function
 
     ''' <summary>Runs the call, answers each message box it opens (yes to a question, else closes it) and gives their texts.</summary>
-    Private Shared Function Tekstovi(ByVal poziv As Action) As List(Of String)
+    Friend Shared Function Tekstovi(ByVal poziv As Action) As List(Of String)
         Dim lista As New List(Of String)
         Using t As New Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()
@@ -134,7 +134,7 @@ Public Class JobsNarudzbeTests
         Next
     End Function
 
-    Private Shared Function Kupaca(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As RMNarudzbeKupacaForm
+    Friend Shared Function Kupaca(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As RMNarudzbeKupacaForm
         Dim nar = Otvori(Of RMNarudzbeKupacaForm)(f, strana, komanda)
         Dim h = nar.Handle
         Ucitana(nar)
@@ -212,7 +212,7 @@ Public Class JobsNarudzbeTests
         End Try
     End Sub
 
-    Private Shared Function Dobavljaca(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As NarudzbeDobavForm
+    Friend Shared Function Dobavljaca(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As NarudzbeDobavForm
         Dim nar = Otvori(Of NarudzbeDobavForm)(f, strana, komanda)
         Dim h = nar.Handle
         Ucitana(nar)
