@@ -10,6 +10,7 @@ Partial Public Class Store
 
     ''' <summary>The answer of a consolidated-order operation, or Nothing for any other operation.</summary>
     Private Function ZbirneNarudzbe(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        If op.Name = "NarudzbeDob_Auto" OrElse op.Name = "RM_NarudzbeDob_NaruciDoMax" Then Return NarudzbaPoPrijedlogu(op, firma, ulaz)
         If Not (op.Name.StartsWith("ZbirneNar_") OrElse op.Name = "ZbirneNarSta_Narucivanje_Snimi") Then Return Nothing
         Dim vrijednost = Function(k As String) As Object
                              Dim v As Object = Nothing
@@ -213,6 +214,77 @@ Partial Public Class Store
             End Select
         End SyncLock
         Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' The supplier order's lines proposed by its wizards, put on the order (ZagID; an article's line there takes the new
+    ''' quantity): NarudzbeDob_Auto orders for Dani days at Posto percent of what the checked warehouses (xNizSklad) sold
+    ''' a day in the period (invoices' lines), less their stock, rounded up (ZaokruziKol) or to three decimals;
+    ''' RM_NarudzbeDob_NaruciDoMax orders up to the maximum of the warehouse's price list (SKC_MAXKOL) less the stock of
+    ''' the warehouse (all warehouses: bSvaSkladista) up to the day, only below the minimum (SKC_MINKOL) when
+    ''' samoIspodMinimum is 1. Both take the articles of the groups named (xNizGrupa / nizGrupa of Vrsta 0; producers 1,
+    ''' importers 2; none named: all) and, unless told otherwise, only those the supplier's calculations brought; the
+    ''' stock is the kept lines in less out (orders and pro-formas move none). The price is the price list's purchase price.
+    ''' </summary>
+    Private Function NarudzbaPoPrijedlogu(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        Dim vrijednost = Function(k As String) As Object
+                             Dim v As Object = Nothing
+                             ulaz.TryGetValue(k, v)
+                             Return v
+                         End Function
+        Dim auto = op.Name = "NarudzbeDob_Auto"
+        Dim niz = Function(k As String) Convert.ToString(vrijednost(k)).Split(","c).Select(Function(x) x.Trim().Trim("'"c)).Where(Function(x) x <> "").ToList()
+        Dim broj = Function(r As DataRow, k As String) If(r Is Nothing OrElse Not r.Table.Columns.Contains(k) OrElse IsDBNull(r(k)) OrElse Convert.ToString(r(k)) = "", 0D, Convert.ToDecimal(r(k), Globalization.CultureInfo.InvariantCulture))
+        Dim tekst = Function(r As DataRow, k As String) If(r Is Nothing OrElse Not r.Table.Columns.Contains(k) OrElse IsDBNull(r(k)), "", Convert.ToString(r(k)))
+        SyncLock _lock
+            Dim robno = Kept(firma, "Robno", True)
+            Dim rmz = RobnaTabela(robno, "tblRMZag"), rms = RobnaTabela(robno, "tblRMSta")
+            Dim narudzba = rmz.Rows.Cast(Of DataRow)().FirstOrDefault(Function(z) Convert.ToString(z("RMZ_ID")) = Convert.ToString(vrijednost("ZagID")))
+            If narudzba Is Nothing Then Return New Dictionary(Of String, Object) From {{"", "ZagID " & Convert.ToString(vrijednost("ZagID")) & "?"}}
+            Dim skladNarudzbe = tekst(narudzba, "RMZ_SKLADISTE")
+            Dim skladista = If(auto, niz("xNizSklad"), If(True.Equals(vrijednost("bSvaSkladista")), Nothing, New List(Of String) From {Convert.ToString(vrijednost("Skladiste"))}))
+            Dim doDana = If(auto, CDate(vrijednost("Dodat")).Date, CDate(vrijednost("Datum")).Date)
+            Dim zaglavlja = rmz.Rows.Cast(Of DataRow)().ToDictionary(Function(z) Convert.ToString(z("RMZ_ID")))
+            Dim vrsta = Function(s As DataRow) CInt(broj(zaglavlja(Convert.ToString(s("RMZ_ID"))), "RMZ_VD")) \ 10
+            Dim datum = Function(s As DataRow) If(IsDBNull(zaglavlja(Convert.ToString(s("RMZ_ID")))("RMZ_DATDOK")), Date.MinValue, CDate(zaglavlja(Convert.ToString(s("RMZ_ID")))("RMZ_DATDOK")).Date)
+            Dim uSkladistima = Function(s As DataRow) skladista Is Nothing OrElse skladista.Contains(tekst(zaglavlja(Convert.ToString(s("RMZ_ID"))), "RMZ_SKLADISTE"))
+            Dim linije = rms.Rows.Cast(Of DataRow)().Where(Function(s) zaglavlja.ContainsKey(Convert.ToString(s("RMZ_ID")))).ToList()
+            Dim stanje = Function(sifra As String) linije.Where(Function(s) Convert.ToString(s("RMS_SIFRA")) = sifra AndAlso uSkladistima(s) AndAlso Not {1, 3}.Contains(vrsta(s)) AndAlso datum(s) <= doDana).Sum(Function(s) broj(s, "RMS_ULAZ") - broj(s, "RMS_IZLAZ"))
+            Dim dobavljac = Convert.ToString(vrijednost("Dobavljac"))
+            Dim samoOdDobavljaca = If(auto, True.Equals(vrijednost("SamoOdDobavljaca")), CInt(vrijednost("bezObziraDobavljaca")) = 0)
+            Dim odDobavljaca = New HashSet(Of String)(linije.Where(Function(s) vrsta(s) = 6 AndAlso tekst(zaglavlja(Convert.ToString(s("RMZ_ID"))), "RMZ_PARTNER") = dobavljac).Select(Function(s) Convert.ToString(s("RMS_SIFRA"))))
+            Dim grupe = niz(If(auto, "xNizGrupa", "nizGrupa"))
+            Dim poljeGrupe = If(auto, "ART_GRUPA", {"ART_GRUPA", "ART_PROIZVID", "ART_UVOZNIK"}(Math.Max(0, Math.Min(2, CInt(vrijednost("Vrsta"))))))
+            Dim artikli = Redovi(Kept(firma, "Artikli", False)).ToDictionary(Function(a) Convert.ToString(a("ART_SIFRA")))
+            Dim cijene = Redovi(Kept(firma, "SkladCijene_Stream", False)).Where(Function(c) Convert.ToString(c("SKC_SKLADISTE")) = If(auto, skladNarudzbe, Convert.ToString(vrijednost("Skladiste")))).ToList()
+            Dim prijedlog As New Dictionary(Of String, Decimal)
+            If auto Then
+                Dim dana = Math.Max(1, (doDana - CDate(vrijednost("OdDat")).Date).Days + 1)
+                For Each g In linije.Where(Function(s) vrsta(s) = 2 AndAlso uSkladistima(s) AndAlso datum(s) >= CDate(vrijednost("OdDat")).Date AndAlso datum(s) <= doDana).GroupBy(Function(s) Convert.ToString(s("RMS_SIFRA")))
+                    Dim kolicina = g.Sum(Function(s) broj(s, "RMS_IZLAZ")) / dana * CInt(vrijednost("Dani")) * CInt(vrijednost("Posto")) / 100D - stanje(g.Key)
+                    prijedlog(g.Key) = If(True.Equals(vrijednost("ZaokruziKol")), Math.Ceiling(kolicina), Math.Round(kolicina, 3))
+                Next
+            Else
+                For Each c In cijene.Where(Function(x) broj(x, "SKC_MAXKOL") > 0)
+                    Dim sifra = Convert.ToString(c("SKC_SIFRA"))
+                    Dim naStanju = stanje(sifra)
+                    If CInt(vrijednost("samoIspodMinimum")) = 1 AndAlso naStanju >= broj(c, "SKC_MINKOL") Then Continue For
+                    prijedlog(sifra) = broj(c, "SKC_MAXKOL") - naStanju
+                Next
+            End If
+            Dim stavke = linije.Where(Function(s) Convert.ToString(s("RMZ_ID")) = Convert.ToString(narudzba("RMZ_ID"))).ToList()
+            For Each par In prijedlog.Where(Function(x) x.Value > 0 AndAlso artikli.ContainsKey(x.Key) AndAlso (grupe.Count = 0 OrElse grupe.Contains(tekst(artikli(x.Key), poljeGrupe))) AndAlso (Not samoOdDobavljaca OrElse odDobavljaca.Contains(x.Key))).OrderBy(Function(x) x.Key)
+                Dim s = stavke.FirstOrDefault(Function(x) Convert.ToString(x("RMS_SIFRA")) = par.Key)
+                If s Is Nothing Then
+                    s = rms.NewRow()
+                    s(0) = NajveciId(robno) + 1 : s("RMZ_ID") = narudzba("RMZ_ID") : s("RMS_SIFRA") = par.Key
+                    s("RMS_NC") = broj(cijene.FirstOrDefault(Function(c) Convert.ToString(c("SKC_SIFRA")) = par.Key), "SKC_NC")
+                    rms.Rows.Add(s)
+                End If
+                s("RMS_POS_UDIOZAVODA") = par.Value
+            Next
+        End SyncLock
+        Return New Dictionary(Of String, Object) From {{"", ""}}
     End Function
 
     ''' <summary>The kept table of the consolidated orders of that name, with its columns (ids and the header's closed mark whole numbers).</summary>

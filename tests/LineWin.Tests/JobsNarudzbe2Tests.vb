@@ -6,7 +6,8 @@ Imports LineWin
 ' The supplier orders' wizards beyond the line wizard (issue 19): the consolidated order of the header wizard
 ' (NarudzbeDobavWizardZag) made from the customer orders, worked in its screen (NarudzbeDobavZbirna) and closed into a
 ' supplier order. Opened from MainForm's ribbon click against the stand-in cloud server (stubs/CloudServer,
-' in-process on 127.0.0.1), seeded and signed in as JobsNarudzbeTests.
+' in-process on 127.0.0.1); the order wizards that propose lines (automatic, up to the maximum) from the documents
+' JobsUpitiTests makes. Seeded as JobsUpitiTests (its articles' limits) with two ways of payment.
 Public Class JobsNarudzbe2Tests
     Implements IDisposable
 
@@ -14,7 +15,16 @@ Public Class JobsNarudzbe2Tests
 
     Public Sub New()
         Prijavi()
-        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, JobsNarudzbeTests.Podaci(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        Dim folder = JobsUpitiTests.Podaci()
+        ' The orders' ways of payment, of a kind (NP_TIP) the invoices take none of by default (as JobsUpitiTests' invoice, without any).
+        Dim placanja As New DataSet("NaciniPlacanja")
+        Dim t = placanja.Tables.Add("tblNaciniPlacanja")
+        For Each k In {"NP_ID", "NP_NAZIV", "NP_AKTIVNO", "NP_TIP"}
+            t.Columns.Add(k)
+        Next
+        t.Rows.Add(1, "Gotovina", 1, 1) : t.Rows.Add(2, "Virman", 1, 2)
+        placanja.WriteXml(Path.Combine(folder, "NaciniPlacanja.xml"), XmlWriteMode.IgnoreSchema)
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, folder, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
         server.Start()
     End Sub
 
@@ -64,7 +74,8 @@ Public Class JobsNarudzbe2Tests
     ' into the archive and a supplier order of K1 with A1 3 is in the supplier orders' list.
     <Fact>
     Public Sub ConsolidatedOrderOfTwoCustomerOrdersClosesIntoASupplierOrder()
-        JobsNarudzbeTests.Sifre()
+        JobsUpitiTests.Ucitaj()
+        classNaciniPlacanja.QueueNaciniPlacanja(1)
         Korpe()
         Using f As New MainForm
             Dim h = f.Handle
@@ -135,6 +146,49 @@ Public Class JobsNarudzbe2Tests
             Sacekaj(5)
             ZatvoriPoruke(Sub() nar.Close())
         End Using
+    End Sub
+
+    ' The supplier order's proposing wizards on an order of D1 in warehouse 1, after JobsUpitiTests' receipt from D1 (A1 10,
+    ' A2 20) and invoice (A1 4, A2 10): up to the maximum (50) only below the minimum gives A1 44 (stock 6 under 10; A2's
+    ' 10 is not under 5); the automatic order without a warehouse is refused, then for 30 days of today's sales at 100 %
+    ' less the stock gives A1 114 (4 x 30 - 6) and A2 290 (10 x 30 - 10).
+    <Fact>
+    Public Sub UpToMaximumAndAutomaticOrdersProposeTheLinesFromStockAndSales()
+        ' The invoice is made outside the archive zone, as JobsUpitiTests makes it (put back after).
+        Dim staro = Tuple.Create(GL_ROBNO, GL_PRO)
+        GL_ROBNO = 1 : GL_PRO = 1
+        Try
+            JobsUpitiTests.Ucitaj()
+            JobsUpitiTests.Dokumenti()
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim nar = JobsNarudzbeTests.Dobavljaca(f, f.rpVP, f.btnVPNaruzbeDobavljaca)
+                Klik(nar.btnNovoZaglavlje)
+                JobsNarudzbeTests.Unesi(nar.txtDobavljac, "D1")
+                nar.LookUpSkladista.EditValue = 1
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(nar.btnSnimiZag)))
+                Assert.True(SacekajDok(Function() nar.GVZag.RowCount = 1 AndAlso CInt(nar.GVZag.GetFocusedRowCellValue(nar.colRMZ_ID)) > 0))
+                Dim naruceno = Function(sifra As String) CDec(nar.GVSta.GetRowCellValue(nar.GVSta.LocateByValue(0, nar.colRMS_SIFRA, sifra), nar.colRMS_POS_UDIOZAVODA))
+                JobsDokumenti2Tests.KlikStavke(nar.btnNaruzbaDoMax)
+                Dim m = Otvorena(Of RMNarDobDoMaxUpitna)(f)
+                m.ceSamoIspodMin.Checked = True
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(m.btnPrintaj)))
+                Assert.True(SacekajDok(Function() nar.GVSta.RowCount = 1))
+                Assert.Equal(44D, naruceno("A1"))
+                JobsDokumenti2Tests.KlikStavke(nar.btnAutoNarudzbe)
+                Dim a = Otvorena(Of NarudzbeDobavAutoForm)(f)
+                Assert.Equal(1, ZatvoriPoruke(Sub() Klik(a.btnKreiraj)))
+                a.gvSkladista.SelectRow(a.gvSkladista.LocateByValue(0, a.gvSkladista.Columns("SKL_ID"), 1))
+                a.dtOdDat.DateTime = Today
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(a.btnKreiraj)))
+                Assert.True(SacekajDok(Function() nar.GVSta.RowCount = 2))
+                Assert.Equal({114D, 290D}, {naruceno("A1"), naruceno("A2")})
+                Sacekaj(5)
+                ZatvoriPoruke(Sub() nar.Close())
+            End Using
+        Finally
+            GL_ROBNO = staro.Item1 : GL_PRO = staro.Item2
+        End Try
     End Sub
 
 End Class

@@ -40,7 +40,7 @@ Public Class JobsUpitiTests
     ' and 4 wholesale, 2 retail, 3 production) and the user's right on them, a supplier and a buyer, their accounts,
     ' a tariff, a unit, an article group, two articles and two services (with their till PLU) and the articles'
     ' prices with their minimum and maximum stock (A1 10..50, A2 5..50 in warehouse 1); the server's seed (rows only).
-    Private Shared Function Podaci() As String
+    Friend Shared Function Podaci() As String
         Dim folder = Path.Combine(Path.GetTempPath(), "JobsUpiti_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         Dim pisi = Sub(porodica As String, tabela As String, kolone As String(), redovi As Object()())
@@ -73,7 +73,7 @@ Public Class JobsUpitiTests
         Return folder
     End Function
 
-    Private Shared Sub Ucitaj()
+    Friend Shared Sub Ucitaj()
         classSklad.QueueSklad(1)
         classSklad.QueueSkladUserRights(1)
         classPartneri.QueuePartneri(1)
@@ -137,7 +137,7 @@ Public Class JobsUpitiTests
 
     ' The goods documents the inquiries read, made through their screens: a receipt calculation in wholesale warehouse
     ' 1 of A1 (10) and A2 (20), and an invoice from it to the buyer K1 of A1 (4 at 2.00) and A2 (10 at 1.00).
-    Private Shared Sub Dokumenti()
+    Friend Shared Sub Dokumenti()
         Using f As New MainForm
             Dim h = f.Handle
             Dim k = Otvori(Of KalkulacijeForm)(f, f.rpVP, f.btnVPKalkulacije)
