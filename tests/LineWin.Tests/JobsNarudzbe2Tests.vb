@@ -191,4 +191,40 @@ Public Class JobsNarudzbe2Tests
         End Try
     End Sub
 
+    ' The invoice's compact print (the print window's kind 12, RMFakturaJUR) of JobsUpitiTests' invoice to K1 (A1 4 x 2.00,
+    ' A2 10 x 1.00): its report opens in a preview, with the invoice's two lines.
+    <Fact>
+    Public Sub CompactInvoicePrintShowsTheInvoicesLines()
+        Dim staro = Tuple.Create(GL_ROBNO, GL_PRO)
+        GL_ROBNO = 1 : GL_PRO = 1
+        Try
+            JobsUpitiTests.Ucitaj()
+            JobsUpitiTests.Dokumenti()
+            Dim id As Integer
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim fak = Otvori(Of FaktureForm)(f, f.rpVP, f.btnVPFakture)
+                h = fak.Handle
+                JobsNarudzbeTests.Ucitana(fak)
+                Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso fak.GVSta.RowCount = 2))
+                id = CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID))
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(fak.btnPrint)))
+                Dim p = Application.OpenForms.OfType(Of FakturePrintForm)().Single()
+                p.rgVrstaDokumenta.EditValue = CShort(12)
+                Dim prije = Application.OpenForms.Count
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(p.btnPrint)))
+                Assert.Equal(prije + 1, Application.OpenForms.Count)
+                Application.OpenForms.Cast(Of Form)().Last().Close()
+                p.Close()
+                ZatvoriPoruke(Sub() fak.Close())
+            End Using
+            ' The report's data, as the print made it.
+            Dim rpt As New RMFakturaJUR(Nothing, False, "", "", id)
+            Dim t = CType(rpt.DataSource, DataSet).Tables("Faktura")
+            Assert.Equal({"A1|4", "A2|10"}, t.Rows.Cast(Of DataRow)().Select(Function(r) r("ARTIKAL_SIFRA") & "|" & CDec(r("KOL")).ToString("0.##")).OrderBy(Function(x) x).ToArray())
+        Finally
+            GL_ROBNO = staro.Item1 : GL_PRO = staro.Item2
+        End Try
+    End Sub
+
 End Class
