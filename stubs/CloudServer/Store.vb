@@ -152,7 +152,7 @@ Partial Public Class Store
         ' The posting of invoices into the ledger, the VAT books and the VAT return (Knjizenje.vb).
         Dim knjizeno = Knjizenje(op, firma, ulaz)
         If knjizeno IsNot Nothing Then Return knjizeno
-        ' The consolidated supplier order made from the customer orders (Narudzbe.vb).
+        ' The consolidated supplier order made from the customer orders and the supplier order's proposing wizards (Narudzbe.vb).
         Dim zbirne = ZbirneNarudzbe(op, firma, ulaz) : If zbirne IsNot Nothing Then Return zbirne
         ' The goods inquiries, worked out from the goods documents that Roba.vb keeps (Kartice.vb).
         Dim upit = RobniUpiti(op, firma, ulaz)
