@@ -154,6 +154,8 @@ Partial Public Class Store
         If knjizeno IsNot Nothing Then Return knjizeno
         ' The service advance invoices' lists, reversal marks and links (Avansne.vb).
         Dim avansne = AvansneFakture(op, firma, ulaz) : If avansne IsNot Nothing Then Return avansne
+        ' The consolidated supplier order made from the customer orders and the supplier order's proposing wizards (Narudzbe.vb).
+        Dim zbirne = ZbirneNarudzbe(op, firma, ulaz) : If zbirne IsNot Nothing Then Return zbirne
         ' The goods inquiries, worked out from the goods documents that Roba.vb keeps (Kartice.vb).
         Dim upit = RobniUpiti(op, firma, ulaz)
         If upit IsNot Nothing Then Return upit
