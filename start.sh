@@ -10,9 +10,6 @@ server=$!
 trap 'kill $server 2>/dev/null' EXIT
 sleep 2
 export MONO_IOMAP=all
-# Mono compiles a custom XML serializer for a service's messages on a worker thread after 50 uses; that compile
-# crashed the process now and then (seen in test runs): the interpreted serializer is used throughout.
-export MONO_XMLSERIALIZER_THS=no
 if [ -n "${DISPLAY:-}" ]; then
   mono src/bin/Debug/LineWin.exe
 else

@@ -6,9 +6,6 @@
 set -euo pipefail
 cd "$(dirname "$0")/.."
 export MONO_IOMAP=all
-# Mono compiles a custom XML serializer for a service's messages on a worker thread after 50 uses; that compile
-# crashed the process now and then (seen in test runs): the interpreted serializer is used throughout.
-export MONO_XMLSERIALIZER_THS=no
 dotnet build tests/LineWin.Tests/LineWin.Tests.vbproj -nologo -v q -clp:NoSummary
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 dll=tests/LineWin.Tests/bin/Debug/LineWin.Tests.dll
