@@ -16,8 +16,15 @@ if [ $# -gt 0 ]; then
   xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$dll" -noshadow -xml "$out/all.xml" "$@" || rc=$?
 else
   for c in $(grep -ho '^Public Class [A-Za-z0-9]*Tests\b' tests/LineWin.Tests/*.vb | awk '{print $3}' | sort); do
-    # A class that hangs (a message box no test answers) is stopped after 10 minutes and counts as failed.
-    timeout -k 30 600 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$dll" -noshadow -xml "$out/$c.xml" -class "LineWin.Tests.$c" || { rc=$?; echo "$c: exit $rc"; }
+    # A class that hangs (a message box no test answers) is stopped after 10 minutes and counts as failed. A Mono
+    # process that dies of a signal (the runtime's own crash, seen as a SIGSEGV while it compiles a service message's
+    # XML serializer on a worker thread) runs the class once more.
+    for try in 1 2; do
+      r=0
+      timeout -k 30 600 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$dll" -noshadow -xml "$out/$c.xml" -class "LineWin.Tests.$c" || r=$?
+      if [ $try = 1 ] && [ $r -gt 128 ] && [ $r -ne 137 ]; then echo "$c: Mono died (exit $r), once more"; else break; fi
+    done
+    if [ $r -ne 0 ]; then rc=$r; echo "$c: exit $r"; fi
   done
 fi
 python3 - "$out" <<'PY' || true
