@@ -21,8 +21,8 @@ Partial Public Class ObracunPlataSingleForm
     ''' payroll's PLZ_LICNI_ODBITAK; the taxable income is the income less the deduction, not below
     ''' zero, or, with ZadanaOsnovica, the taxable income already in the row (entered by hand); the
     ''' tax is taken from it, the net is the income less the tax, and the cash is the net plus the
-    ''' allowances (PLSD_IZNOS) less the deductions (PLO_IZNOSRATE). The row and the fields take the
-    ''' results.
+    ''' allowances (PLSD_IZNOS) less the deductions (PLO_IZNOSRATE). The row (with its gross and the sum of the
+    ''' contributions) and the fields take the results.
     ''' </summary>
     Private Sub Preracun(ByVal ZadanaOsnovica As Boolean)
         Dim st As DataRow = DSPodataka.Tables("PlateStavke").Rows(0)
@@ -44,6 +44,8 @@ Partial Public Class ObracunPlataSingleForm
         Dim dodaci As Decimal = Zbir("Dodaci", "PLSD_IZNOS")
         Dim obustave As Decimal = Zbir("Obustave", "PLO_IZNOSRATE")
 
+        st("PLS_BRUTO") = bruto
+        st("PLS_DOPRINOSIR") = pio + zdr + nez + djer
         st("PLS_PIOR_IZNOS") = pio
         st("PLS_ZDRR_IZNOS") = zdr
         st("PLS_NEZR_IZNOS") = nez

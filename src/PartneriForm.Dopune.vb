@@ -45,6 +45,15 @@ Partial Public Class PartneriForm
         End Set
     End Property
 
+    ''' <summary>
+    ''' The list of the partner cache; opened for the employees (btnPLAZaposleni's PartneriFormMode.Radnici) it shows
+    ''' the partners of type 256 (the options' "all" clears the filter).
+    ''' </summary>
+    Private Sub PartneriForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        If mojPoziv = PoziviPartnerForm.Radnici Then myFilter = "P_TIP = '256'"
+        PopulateGrid()
+    End Sub
+
     ''' <summary>Binds the grid to a view of the partner cache with the current filter (myFilter).</summary>
     Private Sub PopulateGrid()
         dvMain = New DataView(classPartneri.cachePartneri, myFilter, "P_SIFRA", DataViewRowState.CurrentRows)

@@ -141,6 +141,8 @@ Partial Public Class Store
         If porodica.EndsWith("_Byte", StringComparison.OrdinalIgnoreCase) AndAlso Kept(firma, porodica, False) Is Nothing Then porodica = porodica.Substring(0, porodica.Length - 5)
         ' The fixed assets' computed answers (journal jobs, inquiries, inventories) and the volunteers' items (Stalna.vb).
         Dim stalna = StalnaSredstva(op, firma, ulaz) : If stalna IsNot Nothing Then Return stalna
+        ' The payroll's lines, worked out from the headers and the workers, and its statistics (Place.vb).
+        Dim plate = Place(op, firma, ulaz) : If plate IsNot Nothing Then Return plate
         ' The fixed-asset journal's lines (CloudGK SnimiStavku_Stalna ...) are kept apart from the asset list (family
         ' Stalna), as the ledger's under GKStavke; its orders, next order number and print come from them (SSDnevnik.vb).
         If op.Contract = "ICloudGK" AndAlso ({"SnimiStavku_Stalna", "PopulateGrid_Stalna", "LoadStavku_Stalna", "BrisiStavku_Stalna", "PopulateTreeListView_Stalna", "GetZadnjiNalog_Stalna"}.Contains(op.Name) OrElse

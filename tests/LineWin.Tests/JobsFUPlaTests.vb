@@ -21,7 +21,7 @@ Public Class JobsFUPlaTests
     End Sub
 
     ''' <summary>Opens the screen from its ribbon item and runs its Load, which a shown main window's MDI child gets (the test's main window stays hidden).</summary>
-    Private Shared Function Pokreni(Of T As Form)(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As T
+    Friend Shared Function Pokreni(Of T As Form)(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As T
         Dim s = Otvori(Of T)(f, strana, komanda)
         GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(s, New Object() {EventArgs.Empty})
         Return s
@@ -158,11 +158,12 @@ Public Class JobsFUPlaTests
         Assert.Equal({"4300", "4310"}, ponovo.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("PLD_KONTOO"))).ToArray())
     End Sub
 
-    ''' <summary>A partner (tip 254 a company, 256 a worker) saved through the partner list's own service-client save and read back into the cache.</summary>
-    Private Shared Sub NapraviPartnera(ByVal sifra As String, ByVal naziv As String, ByVal tip As Integer)
+    ''' <summary>A partner (tip 254 a company, 256 a worker, with his salary coefficient when given) saved through the partner list's own service-client save and read back into the cache.</summary>
+    Friend Shared Sub NapraviPartnera(ByVal sifra As String, ByVal naziv As String, ByVal tip As Integer, Optional ByVal koeficijent As Decimal = 0D)
         classPartneri.QueuePartneri(1)
         Dim p = classPartneri.cachePartneri.NewRow
         p("P_SIFRA") = sifra : p("P_NAZIV") = naziv : p("P_TIP") = tip : p("P_Aktivno") = 1
+        If koeficijent <> 0D Then p("P_KOEFPLATE") = koeficijent
         Dim cp As New classPartneri()
         cp.SnimiAsync(True, p)
         Assert.True(SacekajDok(Function()

@@ -416,6 +416,9 @@ Namespace DevExpress.XtraPivotGrid
             Select Case type
                 Case PivotSummaryType.Count
                     Return nums.Count
+                Case PivotSummaryType.Custom
+                    ' A custom summary is the CustomSummary event's to give; with no handler the cell stays empty.
+                    Return Nothing
                 Case PivotSummaryType.Max
                     If nums.Count = 0 Then Return Nothing
                     Return nums.Max(Function(v) Convert.ToDecimal(v))

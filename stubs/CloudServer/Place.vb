@@ -1,0 +1,345 @@
+' Stand-in cloud server: the payroll's lines (SolreRel), worked out from the kept payroll headers (family ObracunPlata,
+' tblPlaZag: the month's hours fund PLZ_FOND, the value of a coefficient PLZ_OSNOV, the employee's and the employer's
+' rates, the personal deduction PLZ_LICNI_ODBITAK, the entity PLZ_ENTITET) and the workers (partners of type 256 with
+' their card's salary coefficient, benefited service, deduction coefficient and cost unit). A new header saved with its
+' calculation gets a line for each active worker with the header's rates; a base or an allowance given to all workers
+' is added to each line; a line's editor sends the line, its bases, allowances and deductions, which are kept (family
+' PlaceSta: PlateStavke, Osnovice, Dodaci, Obustave). Each line is worked out as the line editor does it: the gross is
+' the sum of its bases (an hours base: its hours x the hourly rate PLZ_OSNOV x PLS_KOEFPLATE / PLZ_FOND x its rate
+' percent, 100 when none), the employee's contributions its percentages of the gross, the tax of the income less the
+' contributions and the deduction, the cash the net plus the allowances less the deductions. The payroll statistics
+' (per line, per base, per allowance, per deduction) and the lookup of bases and allowances come from the same rows;
+' the statistics' saved pivot definitions (CloudCommon Statistika_*) are kept by name and module.
+Partial Public Class Store
+
+    Private Shared ReadOnly PlaceOperacije As String() = {"SnimiObracun", "PopulateGridSta", "LoadSta", "SnimiStavku", "BrisiStavku", "BrisiMultiStavke", "BrisiObracun",
+        "DodajOsnovicuSvimRadnicima", "DodajNaknaduSvimRadnicima", "AzurirajDatumIsplate", "OsnoviceDodaciSifrarnik_PopulateLookup",
+        "Statistika_Kadrovska", "Statistika_Osnovice", "Statistika_Dodaci", "Statistika_Obustave"}
+
+    ''' <summary>The kept lines' tables (family PlaceSta), made with their columns at the first use.</summary>
+    Private Function PlaceTabele(firma As String) As DataSet
+        Dim ds = Kept(firma, "PlaceSta", True)
+        If ds.Tables.Count = 0 Then
+            Dim s = ds.Tables.Add("PlateStavke")
+            s.Columns.Add("PLS_ID", GetType(Integer)) : s.Columns.Add("PLZ_ID", GetType(Integer)) : s.Columns.Add("PLS_RADNIK")
+            For Each k In {"PLS_BENEFICIRANISTAZ", "PLS_BENEFICIRANISTEPEN", "PLS_SATI", "PLS_BRUTO", "PLS_NETO", "PLS_MR_IZNOS", "PLS_MR_KOEF", "PLS_MR_GOD", "PLS_KOEFPLATE", "PLS_DODATNIKOEF",
+                           "PLS_PIOR_POSTO", "PLS_PIOR_IZNOS", "PLS_ZDRR_POSTO", "PLS_ZDRR_IZNOS", "PLS_NEZR_POSTO", "PLS_NEZR_IZNOS", "PLS_DJER_POSTO", "PLS_DJER_IZNOS",
+                           "PLS_PIO_DOD_IZNOS", "PLS_POR_POSTO", "PLS_POR_IZNOS", "PLS_DODACI", "PLS_OBUSTAVE", "PLS_DOPRINOSIR", "PLS_CASH", "PLS_LICNI_KOEF_ODBITKA",
+                           "PLS_OPOREZIVI_DOHODAK", "PLS_OSOBNI_ODBITAK"}
+                s.Columns.Add(k, GetType(Decimal)).DefaultValue = 0D
+            Next
+            s.Columns.Add("PLS_VRSTAISPLATE", GetType(Short)) : s.Columns.Add("PLS_DATUM_VRIJEME", GetType(Date))
+            Dim o = ds.Tables.Add("Osnovice")
+            o.Columns.Add("ID", GetType(Integer)) : o.Columns.Add("PLS_ID", GetType(Integer)) : o.Columns.Add("PLOS_ID", GetType(Integer)) : o.Columns.Add("PLSO_VRSTA", GetType(Short))
+            o.Columns.Add("PLSO_NAZIV") : o.Columns.Add("PLSO_SATI", GetType(Decimal)) : o.Columns.Add("PLSO_STOPA", GetType(Decimal)) : o.Columns.Add("PLSO_IZNOS", GetType(Decimal))
+            o.Columns.Add("PLOS_MINULI", GetType(Short)) : o.Columns.Add("PLOS_STIM", GetType(Short)) : o.Columns.Add("PLOS_VRSTA", GetType(Short)) : o.Columns.Add("PLOS_TIP", GetType(Short)) : o.Columns.Add("PLOS_STOPA", GetType(Decimal))
+            Dim d = ds.Tables.Add("Dodaci")
+            d.Columns.Add("ID", GetType(Integer)) : d.Columns.Add("PLS_ID", GetType(Integer)) : d.Columns.Add("PLD_ID", GetType(Integer)) : d.Columns.Add("PLSD_IZNOS", GetType(Decimal)) : d.Columns.Add("PLSD_NAZIV")
+            Dim b = ds.Tables.Add("Obustave")
+            b.Columns.Add("PLO_ID", GetType(Integer)) : b.Columns.Add("PLS_ID", GetType(Integer)) : b.Columns.Add("PLO_KREDITID", GetType(Integer)) : b.Columns.Add("KR_POCETNOSTANJE", GetType(Decimal))
+            b.Columns.Add("PLO_PARTNERID") : b.Columns.Add("Uplaceno", GetType(Decimal)) : b.Columns.Add("KR_KAOPOSTOTAK", GetType(Boolean)) : b.Columns.Add("KR_DODAJESENAPOCETNO", GetType(Boolean))
+            b.Columns.Add("KR_RADNIKID") : b.Columns.Add("KR_IZNOSRATE", GetType(Decimal)) : b.Columns.Add("PLO_IZNOSRATE", GetType(Decimal)) : b.Columns.Add("PLO_OPIS")
+            b.Columns.Add("PLO_POZIVNABROJ") : b.Columns.Add("PLO_BROJRACUNA")
+        End If
+        Return ds
+    End Function
+
+    Private Function PlataZaglavlje(firma As String, zagId As Integer) As DataRow
+        Return SSRedovi(firma, "ObracunPlata").FirstOrDefault(Function(x) Convert.ToString(x("PLZ_ID")) = CStr(zagId))
+    End Function
+
+    Private Function PlataRadnik(firma As String, sifra As Object) As DataRow
+        Return SSRedovi(firma, "Partneri").FirstOrDefault(Function(x) Convert.ToString(x("P_SIFRA")) = Convert.ToString(sifra))
+    End Function
+
+    Private Shared Function PlataDjeca(t As DataTable, plsId As Object) As DataRow()
+        Return t.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("PLS_ID")) = Convert.ToString(plsId)).ToArray()
+    End Function
+
+    ''' <summary>Works out one line from its bases, allowances and deductions and its header (see the file's head).</summary>
+    Private Shared Sub PreracunajPlatu(ds As DataSet, st As DataRow, zag As DataRow)
+        Dim fond = SSIznos(zag, "PLZ_FOND")
+        Dim satnica = If(fond = 0D, 0D, SSIznos(zag, "PLZ_OSNOV") * SSIznos(st, "PLS_KOEFPLATE") / fond)
+        Dim bruto = 0D, sati = 0D
+        For Each o In PlataDjeca(ds.Tables("Osnovice"), st("PLS_ID"))
+            If SSIznos(o, "PLOS_VRSTA") = 0D AndAlso SSIznos(o, "PLOS_TIP") <> 5D AndAlso SSIznos(o, "PLSO_IZNOS") = 0D Then
+                o("PLSO_IZNOS") = Math.Round(SSIznos(o, "PLSO_SATI") * satnica * If(SSIznos(o, "PLSO_STOPA") = 0D, 100D, SSIznos(o, "PLSO_STOPA")) / 100D, 2)
+            End If
+            bruto += SSIznos(o, "PLSO_IZNOS") : sati += SSIznos(o, "PLSO_SATI")
+        Next
+        Dim dio = Function(kolona As String) Math.Round(bruto * SSIznos(st, kolona) / 100D, 2)
+        Dim pio = dio("PLS_PIOR_POSTO"), zdr = dio("PLS_ZDRR_POSTO"), nez = dio("PLS_NEZR_POSTO")
+        Dim djer = If(SSIznos(zag, "PLZ_ENTITET") = 0D, 0D, dio("PLS_DJER_POSTO"))
+        Dim dohodak = bruto - pio - zdr - nez - djer
+        Dim odbitak = Math.Round(SSIznos(st, "PLS_LICNI_KOEF_ODBITKA") * SSIznos(zag, "PLZ_LICNI_ODBITAK"), 2)
+        Dim oporezivo = Math.Max(0D, dohodak - odbitak)
+        Dim porez = Math.Round(oporezivo * SSIznos(st, "PLS_POR_POSTO") / 100D, 2)
+        Dim dodaci = PlataDjeca(ds.Tables("Dodaci"), st("PLS_ID")).Sum(Function(x) SSIznos(x, "PLSD_IZNOS"))
+        Dim obustave = PlataDjeca(ds.Tables("Obustave"), st("PLS_ID")).Sum(Function(x) SSIznos(x, "PLO_IZNOSRATE"))
+        st("PLS_SATI") = sati : st("PLS_BRUTO") = bruto
+        st("PLS_PIOR_IZNOS") = pio : st("PLS_ZDRR_IZNOS") = zdr : st("PLS_NEZR_IZNOS") = nez : st("PLS_DJER_IZNOS") = djer
+        st("PLS_PIO_DOD_IZNOS") = dio("PLS_BENEFICIRANISTEPEN") : st("PLS_DOPRINOSIR") = pio + zdr + nez + djer
+        st("PLS_OSOBNI_ODBITAK") = odbitak : st("PLS_OPOREZIVI_DOHODAK") = oporezivo : st("PLS_POR_IZNOS") = porez
+        st("PLS_NETO") = dohodak - porez : st("PLS_DODACI") = dodaci : st("PLS_OBUSTAVE") = obustave : st("PLS_CASH") = dohodak - porez + dodaci - obustave
+    End Sub
+
+    ''' <summary>The header's rates on a line (a new line, or a header saved again with its calculation).</summary>
+    Private Shared Sub PlataStope(st As DataRow, zag As DataRow)
+        For Each k In {({"PLS_PIOR_POSTO", "PLZ_PIOR_POSTO"}), ({"PLS_ZDRR_POSTO", "PLZ_ZDRR_POSTO"}), ({"PLS_NEZR_POSTO", "PLZ_NEZR_POSTO"}), ({"PLS_DJER_POSTO", "PLZ_DJER_POSTO"}), ({"PLS_POR_POSTO", "PLZ_POREZ_POSTO"})}
+            st(k(0)) = SSIznos(zag, k(1))
+        Next
+    End Sub
+
+    ''' <summary>The lines with their worker's name, identity number and cost unit, as the payroll's list and the line editor read them.</summary>
+    Private Function PlataPogled(firma As String, redovi As IEnumerable(Of DataRow)) As DataTable
+        Dim ds = PlaceTabele(firma)
+        Dim t = ds.Tables("PlateStavke").Clone()
+        For Each k In {"RADNIK", "JMBG", "P_JIB", "P_OBRJED"}
+            t.Columns.Add(k)
+        Next
+        For Each r In redovi
+            Dim n = t.NewRow()
+            n.ItemArray = r.ItemArray.Concat({Nothing, Nothing, Nothing, Nothing}).ToArray()
+            Dim p = PlataRadnik(firma, r("PLS_RADNIK"))
+            If p IsNot Nothing Then n("RADNIK") = p("P_NAZIV") : n("JMBG") = p("P_JIB") : n("P_JIB") = p("P_JIB") : n("P_OBRJED") = p("P_OBRJED")
+            t.Rows.Add(n)
+        Next
+        Return t
+    End Function
+
+    ''' <summary>The answer of one of PlaceOperacije (SolreRel); Nothing for any other operation.</summary>
+    Private Function Place(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        If op.Contract = "ICloudCommon" AndAlso {"Statistika_Snimi", "Statistika_Combo", "Statistika_Load", "Statistika_BrisiDefiniciju"}.Contains(op.Name) Then Return StatistikaDefinicije(op, firma, ulaz)
+        If op.Contract <> "ISolreRel" OrElse Not PlaceOperacije.Contains(op.Name) Then Return Nothing
+        Dim gotovo = New Dictionary(Of String, Object) From {{"", True}, {"sMessage", ""}}
+        SyncLock _lock
+            Dim ds = PlaceTabele(firma)
+            Dim stavke = ds.Tables("PlateStavke")
+            Dim noviId = Function(t As DataTable) t.Rows.Cast(Of DataRow)().Select(Function(x) CInt(x(0))).DefaultIfEmpty(0).Max() + 1
+            Dim preracunajSve = Sub(zagId As Integer)
+                                    Dim zag = PlataZaglavlje(firma, zagId)
+                                    For Each st In stavke.Select("PLZ_ID = " & zagId)
+                                        PreracunajPlatu(ds, st, zag)
+                                    Next
+                                End Sub
+            Select Case op.Name
+                Case "SnimiObracun"
+                    ' The header is kept (family ObracunPlata); a new one with its calculation gets the active workers' lines,
+                    ' one saved again with its calculation the header's rates on its lines.
+                    Dim zaglavlja = Kept(firma, "ObracunPlata", True)
+                    Dim kljuc = firma & "|ObracunPlata"
+                    Dim brojac = Math.Max(If(_brojaci.ContainsKey(kljuc), _brojaci(kljuc), 0), NajveciId(zaglavlja))
+                    Dim zagId = CInt(Spoji(zaglavlja, CType(ulaz("xDS"), DataSet).Tables(0), brojac, New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)))
+                    _brojaci(kljuc) = brojac
+                    Dim zag = PlataZaglavlje(firma, zagId)
+                    If Not CBool(ulaz("bSnimiSamoZaglavlje")) AndAlso CBool(ulaz("isNew")) Then
+                        For Each p In SSRedovi(firma, "Partneri").Where(Function(x) Convert.ToString(x("P_TIP")) = "256" AndAlso (Not x.Table.Columns.Contains("P_Aktivno") OrElse IsDBNull(x("P_Aktivno")) OrElse CDec(x("P_Aktivno")) <> 0D))
+                            Dim st = stavke.NewRow()
+                            st("PLS_ID") = noviId(stavke) : st("PLZ_ID") = zagId : st("PLS_RADNIK") = p("P_SIFRA")
+                            For Each k In {"BENEFICIRANISTAZ", "BENEFICIRANISTEPEN", "KOEFPLATE", "DODATNIKOEF", "MR_GOD", "MR_KOEF", "LICNI_KOEF_ODBITKA"}
+                                If p.Table.Columns.Contains("P_" & k) AndAlso Not IsDBNull(p("P_" & k)) Then st("PLS_" & k) = Math.Abs(CDec(p("P_" & k)))
+                            Next
+                            PlataStope(st, zag)
+                            st("PLS_VRSTAISPLATE") = CShort(SSIznos(zag, "PLZ_VrstaIsplate")) : st("PLS_DATUM_VRIJEME") = Date.Now
+                            stavke.Rows.Add(st)
+                        Next
+                    ElseIf Not CBool(ulaz("bSnimiSamoZaglavlje")) AndAlso CBool(ulaz("bPuniPreracun")) Then
+                        For Each st In stavke.Select("PLZ_ID = " & zagId)
+                            PlataStope(st, zag)
+                        Next
+                    End If
+                    preracunajSve(zagId)
+                    Return New Dictionary(Of String, Object) From {{"", zagId}, {"sMessage", ""}}
+                Case "PopulateGridSta"
+                    Dim odgovor As New DataSet("PlaceSta")
+                    odgovor.Tables.Add(PlataPogled(firma, stavke.Select("PLZ_ID = " & CInt(ulaz("ZagID")))))
+                    Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
+                Case "LoadSta"
+                    ' The line (with its worker), its bases, allowances and deductions, in the order the editor names them.
+                    Dim staId = CInt(ulaz("StaID"))
+                    Dim odgovor As New DataSet("PlaceSta")
+                    odgovor.Tables.Add(PlataPogled(firma, stavke.Select("PLS_ID = " & staId)))
+                    For Each ime In {"Osnovice", "Dodaci", "Obustave"}
+                        Dim t = ds.Tables(ime).Clone()
+                        For Each r In PlataDjeca(ds.Tables(ime), staId)
+                            t.ImportRow(r)
+                        Next
+                        odgovor.Tables.Add(t)
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
+                Case "SnimiStavku"
+                    ' The line's values as sent; its bases, allowances and deductions those sent (new ones numbered here).
+                    Dim poslano = CType(ulaz("xDS"), DataSet)
+                    Dim ulazna = poslano.Tables(0).Rows(0)
+                    Dim st = stavke.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("PLS_ID")) = Convert.ToString(ulazna("PLS_ID")))
+                    If st Is Nothing Then Return New Dictionary(Of String, Object) From {{"", False}, {"sMessage", ""}}
+                    For Each c As DataColumn In stavke.Columns
+                        If poslano.Tables(0).Columns.Contains(c.ColumnName) AndAlso Not IsDBNull(ulazna(c.ColumnName)) Then st(c) = ulazna(c.ColumnName)
+                    Next
+                    For i = 1 To 3
+                        Dim t = ds.Tables(i)
+                        For Each r In PlataDjeca(t, st("PLS_ID"))
+                            t.Rows.Remove(r)
+                        Next
+                        If poslano.Tables.Count <= i Then Continue For
+                        For Each r As DataRow In poslano.Tables(i).Rows
+                            If r.RowState = DataRowState.Deleted Then Continue For
+                            Dim n = t.NewRow()
+                            For Each c As DataColumn In t.Columns
+                                If r.Table.Columns.Contains(c.ColumnName) AndAlso Not IsDBNull(r(c.ColumnName)) Then n(c) = r(c.ColumnName)
+                            Next
+                            If IsDBNull(n(0)) OrElse CInt(n(0)) <= 0 Then n(0) = noviId(t)
+                            n("PLS_ID") = st("PLS_ID")
+                            t.Rows.Add(n)
+                        Next
+                    Next
+                    ' An hours base the editor sent without its amount is worked out, and the line with it.
+                    If PlataDjeca(ds.Tables("Osnovice"), st("PLS_ID")).Any(Function(o) SSIznos(o, "PLOS_VRSTA") = 0D AndAlso SSIznos(o, "PLOS_TIP") <> 5D AndAlso SSIznos(o, "PLSO_IZNOS") = 0D AndAlso SSIznos(o, "PLSO_SATI") <> 0D) Then
+                        PreracunajPlatu(ds, st, PlataZaglavlje(firma, CInt(st("PLZ_ID"))))
+                    End If
+                    Return gotovo
+                Case "BrisiStavku", "BrisiMultiStavke", "BrisiObracun"
+                    Dim ids = If(op.Name = "BrisiStavku", {Convert.ToString(ulaz("StaID"))}, If(op.Name = "BrisiMultiStavke", Convert.ToString(ulaz("NizZaBrisanje")).Split(","c).Select(Function(x) x.Trim()).ToArray(),
+                                 stavke.Select("PLZ_ID = " & CInt(ulaz("ObracunID"))).Select(Function(x) Convert.ToString(x("PLS_ID"))).ToArray()))
+                    For Each t As DataTable In ds.Tables
+                        For Each r In t.Rows.Cast(Of DataRow)().Where(Function(x) ids.Contains(Convert.ToString(x("PLS_ID")))).ToList()
+                            t.Rows.Remove(r)
+                        Next
+                    Next
+                    If op.Name = "BrisiObracun" Then
+                        Dim zag = PlataZaglavlje(firma, CInt(ulaz("ObracunID")))
+                        If zag IsNot Nothing Then zag.Table.Rows.Remove(zag)
+                    End If
+                    Return If(op.Name = "BrisiMultiStavke", New Dictionary(Of String, Object) From {{"sMessage", ""}}, gotovo)
+                Case "DodajOsnovicuSvimRadnicima", "DodajNaknaduSvimRadnicima"
+                    ' Each line of the header gets the base (its hours or amount, decIznos) or the allowance: a fixed amount
+                    ' (Vrsta 0), or a daily one (Vrsta 1) for the line's days of eight hours; the lines are worked out again.
+                    Dim zagId = CInt(ulaz("uZagID"))
+                    For Each st In stavke.Select("PLZ_ID = " & zagId)
+                        If op.Name = "DodajOsnovicuSvimRadnicima" Then
+                            Dim t = ds.Tables("Osnovice")
+                            Dim satima = CShort(ulaz("plos_vrsta")) = 0S
+                            t.Rows.Add(noviId(t), st("PLS_ID"), CInt(ulaz("iOsnovica")), CShort(ulaz("Vrsta")), ulaz("nazivOsnovice"), If(satima, CDec(ulaz("decIznos")), 0D), If(satima, CDec(ulaz("plos_stopa")), 0D),
+                                       If(satima, 0D, CDec(ulaz("decIznos"))), ulaz("plos_minuli"), ulaz("plos_stim"), ulaz("plos_vrsta"), ulaz("plos_tip"), ulaz("plos_stopa"))
+                        Else
+                            Dim vrsta = CShort(ulaz("Vrsta"))
+                            If vrsta > 1S Then Continue For
+                            Dim t = ds.Tables("Dodaci")
+                            t.Rows.Add(noviId(t), st("PLS_ID"), CInt(ulaz("iNaknada")), If(vrsta = 0S, CDec(ulaz("decIznos")), Math.Round(CDec(ulaz("decIznos")) * SSIznos(st, "PLS_SATI") / 8D, 2)), ulaz("xNaknada"))
+                        End If
+                    Next
+                    preracunajSve(zagId)
+                    Return gotovo
+                Case "AzurirajDatumIsplate"
+                    Dim zag = PlataZaglavlje(firma, CInt(ulaz("ZagID")))
+                    If zag IsNot Nothing Then zag("PLZ_DATUMISPLATE") = ulaz("DatumIsplate")
+                    Return gotovo
+                Case "OsnoviceDodaciSifrarnik_PopulateLookup"
+                    ' The kept bases (VM their id, DM their name, with their settings) and allowances; the bases again as the
+                    ' third table, which the payroll screen's panel for all workers reads.
+                    Dim odgovor As New DataSet("OsnoviceDodaciSifrarnik")
+                    For Each par In {({"Osnovice", "OsnoviceSifrarnik", "PLOS"}), ({"Dodaci", "DodaciSifrarnik", "PLD"}), ({"Naknade", "OsnoviceSifrarnik", "PLOS"})}
+                        Dim t = odgovor.Tables.Add(par(0))
+                        t.Columns.Add("VM", GetType(Integer)) : t.Columns.Add("DM")
+                        Dim izvor = SSRedovi(firma, par(1))
+                        If izvor.Length > 0 Then
+                            For Each c As DataColumn In izvor(0).Table.Columns
+                                t.Columns.Add(c.ColumnName, c.DataType)
+                            Next
+                        End If
+                        For Each r In izvor
+                            t.Rows.Add({r(par(2) & "_ID"), r(par(2) & "_NAZIV")}.Concat(r.ItemArray).ToArray())
+                        Next
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", odgovor}}
+                Case Else
+                    Return New Dictionary(Of String, Object) From {{"", Zip.Spakuj(PlataStatistika(firma, op.Name.Substring(11)))}, {"sMessage", ""}}
+            End Select
+        End SyncLock
+    End Function
+
+    ''' <summary>
+    ''' A payroll statistic's rows: Kadrovska one a line (the worker's card, the header's period and the line's amounts, the
+    ''' employer's contributions its rates of the gross), Osnovice one a base, Dodaci one an allowance, Obustave one a deduction.
+    ''' </summary>
+    Private Function PlataStatistika(firma As String, vrsta As String) As DataSet
+        Dim ds = PlaceTabele(firma)
+        Dim t As New DataTable(vrsta)
+        Dim stupci = {"ZAPOSLENI", "SIFRA", "OBRJED", "MJESEC:I", "GODINA:I", "DIO:I"}.Concat(
+            If(vrsta = "Kadrovska", {"JMBG", "ENTITET:I", "KOEF:D", "MRGOD:D", "SATI:D", "BRUTO:D", "NETO:D", "DODACI:D", "OBUSTAVE:D", "CASH:D", "PIOR:D", "ZDRR:D", "NEZR:D", "DJER:D", "PIODOD:D", "POR:D",
+                                     "DOPRINOSIR:D", "PIOF:D", "ZDRF:D", "NEZF:D", "DOPRINOSIF:D", "ODJEL", "RADNOMJESTO"},
+            If(vrsta = "Osnovice", {"OSNOVICA", "SATI:D", "STOPA:D", "BRUTO:D"}, If(vrsta = "Dodaci", {"DODATAK", "IZNOS:D"}, {"OBUSTAVA", "IZNOS:D"}))))
+        For Each s In stupci
+            t.Columns.Add(s.Split(":"c)(0), If(s.EndsWith(":D"), GetType(Decimal), If(s.EndsWith(":I"), GetType(Integer), GetType(String))))
+        Next
+        For Each st As DataRow In ds.Tables("PlateStavke").Rows
+            Dim zag = PlataZaglavlje(firma, CInt(st("PLZ_ID")))
+            If zag Is Nothing Then Continue For
+            Dim p = PlataRadnik(firma, st("PLS_RADNIK"))
+            Dim zajednicko As Object() = {If(p Is Nothing, st("PLS_RADNIK"), p("P_NAZIV")), st("PLS_RADNIK"), If(p Is Nothing, DBNull.Value, p("P_OBRJED")), zag("PLZ_MJESEC"), zag("PLZ_GODINA"), zag("PLZ_DIO")}
+            Dim bruto = SSIznos(st, "PLS_BRUTO")
+            Dim firme = {"PLZ_PIOF_POSTO", "PLZ_ZDRF_POSTO", "PLZ_NEZF_POSTO"}.Select(Function(k) Math.Round(bruto * SSIznos(zag, k) / 100D, 2)).ToArray()
+            Select Case vrsta
+                Case "Kadrovska"
+                    t.Rows.Add(zajednicko.Concat({If(p Is Nothing, DBNull.Value, p("P_JIB")), zag("PLZ_ENTITET"), st("PLS_KOEFPLATE"), st("PLS_MR_GOD"), st("PLS_SATI"), bruto, st("PLS_NETO"), st("PLS_DODACI"), st("PLS_OBUSTAVE"), st("PLS_CASH"),
+                                                  st("PLS_PIOR_IZNOS"), st("PLS_ZDRR_IZNOS"), st("PLS_NEZR_IZNOS"), st("PLS_DJER_IZNOS"), st("PLS_PIO_DOD_IZNOS"), st("PLS_POR_IZNOS"), st("PLS_DOPRINOSIR"),
+                                                  firme(0), firme(1), firme(2), firme.Sum(), If(p Is Nothing, DBNull.Value, p("P_ODJEL")), If(p Is Nothing, DBNull.Value, p("P_RADNOMJESTO"))}).ToArray())
+                Case "Osnovice"
+                    For Each o In PlataDjeca(ds.Tables("Osnovice"), st("PLS_ID"))
+                        t.Rows.Add(zajednicko.Concat({o("PLSO_NAZIV"), o("PLSO_SATI"), o("PLSO_STOPA"), o("PLSO_IZNOS")}).ToArray())
+                    Next
+                Case "Dodaci"
+                    For Each d In PlataDjeca(ds.Tables("Dodaci"), st("PLS_ID"))
+                        t.Rows.Add(zajednicko.Concat({d("PLSD_NAZIV"), d("PLSD_IZNOS")}).ToArray())
+                    Next
+                Case Else
+                    For Each b In PlataDjeca(ds.Tables("Obustave"), st("PLS_ID"))
+                        t.Rows.Add(zajednicko.Concat({b("PLO_OPIS"), b("PLO_IZNOSRATE")}).ToArray())
+                    Next
+            End Select
+        Next
+        Dim odgovor As New DataSet(vrsta)
+        odgovor.Tables.Add(t)
+        Return odgovor
+    End Function
+
+    ''' <summary>
+    ''' The pivots' saved definitions (CloudCommon Statistika_Snimi, _Combo, _Load, _BrisiDefiniciju): a layout is kept under
+    ''' its name, its module (the statistic's kind) and its option (Radio), a new one (ID 0) under a new id (family
+    ''' StatistikaDefinicije); the lookup lists those of a module (STA_ID, STA_NAZIV).
+    ''' </summary>
+    Private Function StatistikaDefinicije(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        SyncLock _lock
+            Dim ds = Kept(firma, "StatistikaDefinicije", True)
+            If ds.Tables.Count = 0 Then
+                Dim n = ds.Tables.Add("Statistika")
+                n.Columns.Add("STA_ID", GetType(Integer)) : n.Columns.Add("STA_NAZIV") : n.Columns.Add("STA_RADIO", GetType(Short)) : n.Columns.Add("STA_MODUL", GetType(Short)) : n.Columns.Add("STA_DATA", GetType(Byte()))
+            End If
+            Dim t = ds.Tables(0)
+            Dim po = Function(id As Object) t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("STA_ID")) = Convert.ToString(id))
+            Select Case op.Name
+                Case "Statistika_Snimi"
+                    Dim r = po(ulaz("ID_0AsNew"))
+                    If r Is Nothing Then r = t.Rows.Add(t.Rows.Cast(Of DataRow)().Select(Function(x) CInt(x("STA_ID"))).DefaultIfEmpty(0).Max() + 1)
+                    r("STA_NAZIV") = ulaz("Naziv") : r("STA_RADIO") = ulaz("Radio") : r("STA_MODUL") = ulaz("Modul") : r("STA_DATA") = ulaz("Data")
+                    Return New Dictionary(Of String, Object) From {{"", CInt(r("STA_ID"))}}
+                Case "Statistika_Combo"
+                    Dim odgovor As New DataSet("Statistika")
+                    Dim lista = odgovor.Tables.Add("Statistika")
+                    lista.Columns.Add("STA_ID", GetType(Integer)) : lista.Columns.Add("STA_NAZIV")
+                    For Each r In t.Select("STA_MODUL = " & CShort(ulaz("ZaModul")), "STA_NAZIV")
+                        lista.Rows.Add(r("STA_ID"), r("STA_NAZIV"))
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", odgovor}}
+                Case "Statistika_Load"
+                    Dim r = po(ulaz("ID"))
+                    Return New Dictionary(Of String, Object) From {{"", If(r Is Nothing, New Byte() {}, r("STA_DATA"))}, {"Radio", If(r Is Nothing, 0S, r("STA_RADIO"))}}
+                Case Else
+                    Dim r = po(ulaz("ID"))
+                    If r IsNot Nothing Then t.Rows.Remove(r)
+                    Return New Dictionary(Of String, Object) From {{"", ""}}
+            End Select
+        End SyncLock
+    End Function
+
+End Class
