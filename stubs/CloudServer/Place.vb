@@ -9,7 +9,8 @@
 ' percent, 100 when none), the employee's contributions its percentages of the gross, the tax of the income less the
 ' contributions and the deduction, the cash the net plus the allowances less the deductions. The payroll statistics
 ' (per line, per base, per allowance, per deduction) and the lookup of bases and allowances come from the same rows;
-' the statistics' saved pivot definitions (CloudCommon Statistika_*) are kept by name and module.
+' the statistics' saved pivot definitions (CloudCommon Statistika_*) are kept by name and module; the attendance's entries
+' (Evidencija_*) are kept as sent and listed by period, department and worker.
 Partial Public Class Store
 
     Private Shared ReadOnly PlaceOperacije As String() = {"SnimiObracun", "PopulateGridSta", "LoadSta", "SnimiStavku", "BrisiStavku", "BrisiMultiStavke", "BrisiObracun",
@@ -110,6 +111,7 @@ Partial Public Class Store
     ''' <summary>The answer of one of PlaceOperacije (SolreRel); Nothing for any other operation.</summary>
     Private Function Place(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
         If op.Contract = "ICloudCommon" AndAlso {"Statistika_Snimi", "Statistika_Combo", "Statistika_Load", "Statistika_BrisiDefiniciju"}.Contains(op.Name) Then Return StatistikaDefinicije(op, firma, ulaz)
+        If op.Contract = "ISolreRel" AndAlso {"Evidencija_Snimi", "Evidencija_Load", "Evidencija_Brisi", "Evidencija_PopulatePeriod", "Evidencija_PopulateOdjel", "Evidencija_PopulateZaposleni", "Evidencija_PopulateCBORadnici", "Evidencija_PopulateGrid"}.Contains(op.Name) Then Return Evidencija(op, firma, ulaz)
         If op.Contract <> "ISolreRel" OrElse Not PlaceOperacije.Contains(op.Name) Then Return Nothing
         Dim gotovo = New Dictionary(Of String, Object) From {{"", True}, {"sMessage", ""}}
         SyncLock _lock
@@ -338,6 +340,103 @@ Partial Public Class Store
                     Dim r = po(ulaz("ID"))
                     If r IsNot Nothing Then t.Rows.Remove(r)
                     Return New Dictionary(Of String, Object) From {{"", ""}}
+            End Select
+        End SyncLock
+    End Function
+
+    ''' <summary>
+    ''' The attendance (SolreRel Evidencija_*): an entry (EV_ year, month 801-812, part, worker, kind of work = a base's id,
+    ''' hours, date, note) is kept as sent, a new one (ID -1) under a new id (family Evidencija); the periods are those
+    ''' of the kept entries, the departments and employees those of the workers (partners of type 256), the list the
+    ''' period's entries (of the department and worker when chosen) with the worker's and the kind of work's names.
+    ''' </summary>
+    Private Function Evidencija(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        SyncLock _lock
+            Dim ds = Kept(firma, "Evidencija", True)
+            If ds.Tables.Count = 0 Then
+                Dim n = ds.Tables.Add("Evidencija")
+                For Each k In {"EV_ID:I", "EV_GODINA:S", "EV_MJESEC:S", "EV_DIO:S", "EV_RADNIKID", "EV_VRSTARADAID:I", "EV_SATI:D", "EV_PRIJAVIO:G", "EV_VERIFICIRAO:G", "EV_DATUM:T", "EV_NAPOMENA", "EV_RBR", "EV_OPIS"}
+                    n.Columns.Add(k.Split(":"c)(0), If(k.EndsWith(":I"), GetType(Integer), If(k.EndsWith(":S"), GetType(Short), If(k.EndsWith(":D"), GetType(Decimal), If(k.EndsWith(":G"), GetType(Guid), If(k.EndsWith(":T"), GetType(Date), GetType(String)))))))
+                Next
+            End If
+            Dim t = ds.Tables(0)
+            Dim radnici = SSRedovi(firma, "Partneri").Where(Function(x) Convert.ToString(x("P_TIP")) = "256").ToArray()
+            Dim naziv = Function(sifra As Object) radnici.Where(Function(x) Convert.ToString(x("P_SIFRA")) = Convert.ToString(sifra)).Select(Function(x) x("P_NAZIV")).FirstOrDefault()
+            Dim odjel = Function(sifra As Object) radnici.Where(Function(x) Convert.ToString(x("P_SIFRA")) = Convert.ToString(sifra)).Select(Function(x) Convert.ToString(x("P_ODJEL"))).FirstOrDefault()
+            Dim tablica = Function(ime As String, stupci As String())
+                              Dim odgovor As New DataSet(ime)
+                              Dim n = odgovor.Tables.Add(ime)
+                              For Each k In stupci
+                                  n.Columns.Add(k.Split(":"c)(0), If(k.EndsWith(":S"), GetType(Short), GetType(String)))
+                              Next
+                              Return odgovor
+                          End Function
+            Select Case op.Name
+                Case "Evidencija_Snimi"
+                    Dim r = CType(ulaz("DS"), DataSet).Tables(0).Rows(0)
+                    Dim id = CInt(ulaz("ID"))
+                    Dim red = t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) CInt(x("EV_ID")) = id)
+                    If red Is Nothing Then
+                        id = t.Rows.Cast(Of DataRow)().Select(Function(x) CInt(x("EV_ID"))).DefaultIfEmpty(0).Max() + 1
+                        red = t.Rows.Add(id)
+                    End If
+                    For Each c As DataColumn In t.Columns
+                        If c.Ordinal > 0 AndAlso r.Table.Columns.Contains(c.ColumnName) Then red(c) = r(c.ColumnName)
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", id}}
+                Case "Evidencija_Load", "Evidencija_Brisi"
+                    Dim redovi = t.Select("EV_ID = " & CInt(ulaz("ID")))
+                    If op.Name = "Evidencija_Brisi" Then
+                        For Each r In redovi
+                            t.Rows.Remove(r)
+                        Next
+                        Return New Dictionary(Of String, Object)
+                    End If
+                    Dim odgovor As New DataSet("Evidencija")
+                    odgovor.Tables.Add(t.Clone())
+                    For Each r In redovi
+                        odgovor.Tables(0).ImportRow(r)
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", odgovor}}
+                Case "Evidencija_PopulatePeriod"
+                    Dim odgovor = tablica("Period", {"EV_GODINA:S", "EV_MJESEC:S", "Mjesec", "EV_DIO:S"})
+                    For Each g In t.Rows.Cast(Of DataRow)().GroupBy(Function(x) Tuple.Create(CShort(x("EV_GODINA")), CShort(x("EV_MJESEC")), CShort(x("EV_DIO")))).OrderBy(Function(x) x.Key.Item1).ThenBy(Function(x) x.Key.Item2).ThenBy(Function(x) x.Key.Item3)
+                        odgovor.Tables(0).Rows.Add(g.Key.Item1, g.Key.Item2, CStr(g.Key.Item2 Mod 100), g.Key.Item3)
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
+                Case "Evidencija_PopulateOdjel"
+                    Dim odgovor = tablica("Odjel", {"P_ODJEL"})
+                    For Each o In radnici.Select(Function(x) Convert.ToString(x("P_ODJEL"))).Distinct().OrderBy(Function(x) x)
+                        odgovor.Tables(0).Rows.Add(o)
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
+                Case "Evidencija_PopulateZaposleni", "Evidencija_PopulateCBORadnici"
+                    Dim cbo = op.Name.EndsWith("CBORadnici")
+                    Dim odgovor = tablica("Zaposleni", If(cbo, {"VM", "DM"}, {"P_SIFRA", "P_NAZIV", "P_ODJEL", "ODJEL2", "OTISAO"}))
+                    For Each p In radnici.OrderBy(Function(x) Convert.ToString(x("P_SIFRA")))
+                        ' The leaving day as year-month-day text, which the list compares with today's; one still employed has none:
+                        ' the last day. The list for an entry gives those still employed unless all are asked for (isSvi 1).
+                        Dim otisao = If(p.Table.Columns.Contains("P_OTISAO") AndAlso TypeOf p("P_OTISAO") Is Date, CDate(p("P_OTISAO")), Date.MaxValue).ToString("yyyy-MM-dd")
+                        If cbo AndAlso otisao < Date.Today.ToString("yyyy-MM-dd") AndAlso CShort(ulaz("isSvi")) = 0S Then Continue For
+                        odgovor.Tables(0).Rows.Add(If(cbo, {p("P_SIFRA"), p("P_NAZIV")}, {p("P_SIFRA"), p("P_NAZIV"), p("P_ODJEL"), p("P_ODJEL"), otisao}))
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}, {"errMsg", ""}}
+                Case Else
+                    ' Evidencija_PopulateGrid
+                    Dim odgovor As New DataSet("Evidencija")
+                    Dim n = t.Clone()
+                    For Each k In {"Mjesec", "Radnik", "VrstaRada", "Prijavio", "Verificirao", "Odjel"}
+                        n.Columns.Add(k)
+                    Next
+                    odgovor.Tables.Add(n)
+                    Dim osnovice = SSRedovi(firma, "OsnoviceSifrarnik")
+                    For Each r In t.Rows.Cast(Of DataRow)().Where(Function(x) CShort(x("EV_GODINA")) = CShort(ulaz("Godina")) AndAlso CShort(x("EV_MJESEC")) = CShort(ulaz("Mjesec")) AndAlso CShort(x("EV_DIO")) = CShort(ulaz("Dio")) AndAlso
+                                                                      (Convert.ToString(ulaz("Odjel")) = "" OrElse odjel(x("EV_RADNIKID")) = Convert.ToString(ulaz("Odjel"))) AndAlso
+                                                                      (Convert.ToString(ulaz("RadnikID")) = "" OrElse Convert.ToString(x("EV_RADNIKID")) = Convert.ToString(ulaz("RadnikID"))))
+                        Dim v = osnovice.FirstOrDefault(Function(x) Convert.ToString(x("PLOS_ID")) = Convert.ToString(r("EV_VRSTARADAID")))
+                        n.Rows.Add(r.ItemArray.Concat({CStr(CShort(r("EV_MJESEC")) Mod 100), naziv(r("EV_RADNIKID")), If(v Is Nothing, Nothing, v("PLOS_NAZIV")), Nothing, Nothing, odjel(r("EV_RADNIKID"))}).ToArray())
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
             End Select
         End SyncLock
     End Function

@@ -20,8 +20,8 @@ Public Class JobsPlate2Tests
         server.Stop()
     End Sub
 
-    ''' <summary>The workers and the base (Redovan rad: hours, work), then the payroll screen with March saved and the base given to all workers.</summary>
-    Private Shared Function ObracunSaOsnovicom(ByVal f As MainForm) As ObracunPlataForm
+    ''' <summary>The workers (and a company) and the base Redovan rad (hours, work) through its screen.</summary>
+    Private Shared Sub RadniciIOsnovica(ByVal f As MainForm)
         JobsFUPlaTests.NapraviPartnera("R1", "Marko Markovic", 256, 2D)
         JobsFUPlaTests.NapraviPartnera("R2", "Ana Anic", 256, 1.5D)
         JobsFUPlaTests.NapraviPartnera("B1", "Banka d.d.", 254)
@@ -32,6 +32,11 @@ Public Class JobsPlate2Tests
         os.cboTipObracuna.SelectedIndex = 0
         Klik(os.btnPrintaj)
         os.Close()
+    End Sub
+
+    ''' <summary>The workers and the base, then the payroll screen with March saved and the base given to all workers.</summary>
+    Private Shared Function ObracunSaOsnovicom(ByVal f As MainForm) As ObracunPlataForm
+        RadniciIOsnovica(f)
         Dim o = JobsFUPlaTests.Pokreni(Of ObracunPlataForm)(f, f.rpPLACE, f.btnPlateObracun)
         Klik(o.btnNovoZaglavlje)
         o.txtPLZ_GODINA.Text = "2026"
@@ -125,6 +130,46 @@ Public Class JobsPlate2Tests
             Dim lista = CType(p.GCC.DataSource, DataView)
             Assert.Equal({"R1"}, lista.Cast(Of DataRowView).Select(Function(r) CStr(r("P_SIFRA"))).ToArray())
             p.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AttendanceEntriesOfTwoWorkersAreSavedAndListedForTheirPeriodAndWorker()
+        Using f As New MainForm
+            RadniciIOsnovica(f)
+            Dim ev = JobsFUPlaTests.Pokreni(Of PlateEvidencijaForm)(f, f.rpPLACE, f.btnPLAEvidencija)
+            For Each par In {({"R1", "8"}), ({"R2", "6"})}
+                Klik(ev.btnNovi)
+                Dim s = f.MdiChildren.OfType(Of PlateEvidencijaSingle)().Single(Function(x) Not x.IsDisposed)
+                GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(s, New Object() {EventArgs.Empty})
+                s.cboGodina.EditValue = 2026S
+                s.cboMjesec.EditValue = 803
+                s.cboDio.EditValue = 1S
+                s.cboRadnik.EditValue = par(0)
+                s.cboVrstaRada.EditValue = CType(s.cboVrstaRada.Properties.DataSource, DataTable).Rows(0)("VM")
+                s.ceSati.EditValue = CDec(par(1))
+                If par(0) = "R1" Then
+                    s.deDatum.EditValue = #4/10/2026#
+                    Assert.Equal(1, ZatvoriPoruke(Sub() Klik(s.btnSnimi)))
+                End If
+                s.deDatum.EditValue = #3/10/2026#
+                Klik(s.btnSnimi)
+                Assert.True(SacekajDok(Function() s.IsDisposed))
+            Next
+            ev.Close()
+            ev = JobsFUPlaTests.Pokreni(Of PlateEvidencijaForm)(f, f.rpPLACE, f.btnPLAEvidencija)
+            Dim period = CType(ev.gcPeriod.DataSource, DataTable)
+            Assert.Equal(1, period.Rows.Count)
+            Assert.Equal(803, CInt(period.Rows(0)("EV_MJESEC")))
+            Assert.Equal(2, CType(ev.GCZaposleni.DataSource, DataView).Count)
+            For Each par In {Tuple.Create(0, "Marko Markovic", 8D), Tuple.Create(1, "Ana Anic", 6D)}
+                ev.GVZaposleni.FocusedRowHandle = par.Item1
+                Dim unosi = CType(ev.GCEvidencija.DataSource, DataTable)
+                Assert.Equal(par.Item2, unosi.Rows.Cast(Of DataRow).Single()("Radnik"))
+                Assert.Equal(par.Item3, CDec(unosi.Rows(0)("EV_SATI")))
+                Assert.Equal("Redovan rad", unosi.Rows(0)("VrstaRada"))
+            Next
+            ev.Close()
         End Using
     End Sub
 
