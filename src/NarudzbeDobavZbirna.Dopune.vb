@@ -103,6 +103,28 @@ Partial Public Class NarudzbeDobavZbirna
     Private Sub btnOtkazSkladista_Click(sender As Object, e As EventArgs) Handles btnOtkazSkladista.Click
         gcOdredivanjeSkladistaCijena.Visible = False
     End Sub
+
+    ''' <summary>
+    ''' The central-warehouse panel's save, as CjenDobavBeldeliaForm's panel of the same controls saves its warehouse:
+    ''' the chosen warehouse becomes the firm setting CD_CentralnoSklad that the screen reads on opening
+    ''' (CentralnoSkladiste), is sent to the server (SnimiPromjeneFirmaSettings), and the lines are read again for it.
+    ''' </summary>
+    Private Sub btnSnimiSkladiste_Click(sender As Object, e As EventArgs) Handles btnSnimiSkladiste.Click
+        If LookUpSkladista.EditValue Is Nothing Then
+            WarningMessage("Molimo odaberite skladište!")
+            Exit Sub
+        End If
+        CentralnoSkladiste = CInt(LookUpSkladista.EditValue)
+        Dim kljuc As String = FirmaSettingsEnum.CD_.ToString & CENTRALNOSKLAD
+        If FirmaSettings.Contains(kljuc) Then
+            FirmaSettings(kljuc).Value1 = CStr(CentralnoSkladiste)
+        Else
+            FirmaSettings.Add(New classFirmaSettings With {.Naziv = kljuc, .Value1 = CStr(CentralnoSkladiste), .Value2 = "", .uBazi = 0}, kljuc)
+        End If
+        SnimiPromjeneFirmaSettings(0, kljuc)
+        gcOdredivanjeSkladistaCijena.Visible = False
+        PopulateGrid()
+    End Sub
 #End Region
 
 End Class

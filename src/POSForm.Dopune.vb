@@ -686,8 +686,8 @@ Partial Public Class POSForm
 
     ''' <summary>
     ''' The till's store as after a change of its parameters (ParametriProcCallBack: the entry fields, the store's
-    ''' retail row, or no work without it), the store's header data for the receipt, an empty receipt and the
-    ''' walk-in buyer.
+    ''' retail row, or no work without it), the store's header data for the receipt, an empty receipt, the store's
+    ''' articles list and the walk-in buyer.
     ''' </summary>
     Private Sub POSForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         isLoading = True
@@ -696,6 +696,8 @@ Partial Public Class POSForm
         If drSkladPOS IsNot Nothing Then myVS = CType(drSkladPOS("POS_VRSTA_SKLADISTA"), VrsteSkladista)
         bFiskalizacijaOK = (FiskVrstaG <> FiskalniPrinter.NEPOSTOJECI)
         BindOsnovniGrid()
+        ' The articles list of the till's store (the articles of the groups shown on the till, with their group colour).
+        If Not radOnemogucen Then GCArtikli.DataSource = classCjenovnik.PopulateArtikliPOS_LINQ(GetKasa.Skladiste)
         isLoading = False
         If Not radOnemogucen Then PostaviPraznogKupca()
     End Sub
@@ -752,6 +754,100 @@ Partial Public Class POSForm
     ''' <summary>A closed till frees MainForm's single instance, so the ribbon opens it again (as POSFormV3 does).</summary>
     Private Sub POSForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
         fPOSKasa = Nothing
+    End Sub
+
+    ''' <summary>
+    ''' The buyer typed into txtKupac (with UnosPartnera 1 the recipient's code), looked up as the touch till's payment
+    ''' screen looks it up (TouchPlacanjeForm.KupacLostFocus): an unknown code opens the partner list (a leading "-"
+    ''' searches by name), a buyer whose invoices are blocked is refused (LR 2551; with UnosPartnera 1 only one without
+    ''' a head office) and the walk-in buyer comes back; a buyer's code emptied gives the walk-in buyer back. The found
+    ''' partner stays in cPartner for txtKupac_Validated.
+    ''' </summary>
+    Private Sub txtKupac_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles txtKupac.Validating
+        Dim Sifra As String = txtKupac.Text.Trim
+        If Sifra = "" Then
+            lbnKupac.Text = String.Empty
+            If Not String.IsNullOrEmpty(myKupac.Kupac) AndAlso myKupac.Kupac <> GetFirma.GenerickiPartnerMaloprodaje Then PostaviPraznogKupca()
+            Exit Sub
+        End If
+        cPartner = New classPartneri(Sifra)
+        Dim Ok As Boolean = True
+        If cPartner.Naziv = "" Then
+            cPartner.Dispose()
+            Using pf As New PartneriForm(1)
+                If Sifra.StartsWith("-") Then pf.VrstaPoziva = VrstaPozivaEnum.Naziv
+                pf.SetPartnerPuniCallBack = New SetPartnerPuniDelegat(AddressOf PartnerPuniCallBack)
+                pf.PosiljalacVrijednost = Sifra
+                Ok = (pf.ShowDialog(Me) = DialogResult.OK)
+            End Using
+            cPartner = New classPartneri(txtKupac.Text)
+        End If
+        If Ok AndAlso cPartner.IsZabranjeneFakture AndAlso Not (GetKasa.UnosPartnera = 1 AndAlso cPartner.CentralaKupca <> "") Then
+            WarningMessage(LR(2551))
+            Ok = False
+        End If
+        If Not Ok OrElse cPartner.Naziv = "" Then
+            cPartner.Dispose()
+            cPartner = Nothing
+            txtKupac.Text = String.Empty
+            lbnKupac.Text = String.Empty
+            PostaviPraznogKupca()
+            e.Cancel = True
+            Exit Sub
+        End If
+        txtKupac.Text = cPartner.Sifra
+        lbnKupac.Text = cPartner.Naziv
+        myKupac.Kupac = cPartner.Sifra
+        myKupac.NazivKupca = cPartner.Naziv
+        myKupac.Primalac = cPartner.Sifra
+        myKupac.PrimalacOpis = cPartner.PuniOpisPrimaoca
+        myKupac.ObrJedPartner = cPartner.ObrJed
+        myKupac.DPOKupac = cPartner.DogovoreniDPO
+        myKupac.KnjigaKIFKupac = cPartner.PDVKnjigaKIF
+        myKupac.KupacUpozorenje = cPartner.Upozorenje
+        ' Type "254" partners take the legal-entity receivable account, the others the natural-person one; the
+        ' firm's country chooses the domestic or the foreign account.
+        If cPartner.TIP = "254" Then
+            myKupac.KontoPar = If(cPartner.DrzavaPartnera = GetFirma.DrzavaID, GetFirma.KontoKupacBHPravno, GetFirma.KontoKupacSTPravno)
+        Else
+            myKupac.KontoPar = If(cPartner.DrzavaPartnera = GetFirma.DrzavaID, GetFirma.KontoKupacBHFizicko, GetFirma.KontoKupacSTFizicko)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The accepted buyer's address and numbers go to the receipt's buyer (as TouchPlacanjeForm's txtKupac_Validated),
+    ''' and what is left of his debt limit is shown (PrikaziPreostaloZaduzenjePartnera, as FaktureForm shows it).
+    ''' </summary>
+    Private Sub txtKupac_Validated(sender As Object, e As EventArgs) Handles txtKupac.Validated
+        If cPartner Is Nothing Then Exit Sub
+        myKupac.DrzavaKupac = cPartner.DrzavaPartnera
+        myKupac.JIB = cPartner.JIB
+        myKupac.PIB = cPartner.PIB_LK
+        myKupac.ZIP = cPartner.Zip
+        myKupac.Adresa = cPartner.Ulica
+        myKupac.Grad = cPartner.GradIme
+        myKupac.TipPartnera = cPartner.TipPartnera
+        PrikaziPreostaloZaduzenjePartnera(cPartner.Sifra, cPartner.MaksimalniDug, cPartner.MaxDugTip, cPartner.Otisao)
+        cPartner.Dispose()
+        cPartner = Nothing
+    End Sub
+
+    ''' <summary>The partner chosen in the partner list goes into the buyer field (as TouchPlacanjeForm's).</summary>
+    Private Sub PartnerPuniCallBack(ByVal PartnerSifra As String, ByVal partnerNaziv As String, ByVal knjigaKUF As Short, ByVal knjigaKIF As Short, ByVal isPDVObveznik As Boolean, ByVal isDomaci As Boolean, ByVal porukaUpozorenja As String, ByVal TipPartnera As String, ByVal isZabranjeneFakture As Boolean, ByVal DPO As Integer)
+        txtKupac.Text = PartnerSifra
+        lbnKupac.Text = partnerNaziv
+    End Sub
+
+    ''' <summary>
+    ''' The articles list paints each article in its group's colour (AGP_BOJA, chosen for the till in
+    ''' ArtikliKategorijeForm and carried by the list's hidden column); a group without one keeps the grid's colour.
+    ''' </summary>
+    Private Sub gvArtikli_RowStyle(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowStyleEventArgs) Handles gvArtikli.RowStyle
+        If e.RowHandle < 0 Then Exit Sub
+        Dim boja As Integer = CInt(NullToNula(gvArtikli.GetRowCellValue(e.RowHandle, colAGP_BOJA2)))
+        If boja = 0 Then Exit Sub
+        e.Appearance.BackColor = Color.FromArgb(boja)
+        e.Appearance.BackColor2 = Color.FromArgb(boja)
     End Sub
 
     ''' <summary>The buyer's card, for users who may see the ledger (as on FaktureForm).</summary>

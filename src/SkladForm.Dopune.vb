@@ -158,6 +158,50 @@ Partial Public Class SkladForm
         isNew = False
     End Sub
 
+    ''' <summary>
+    ''' A click on the header or footer picture picks the picture from a file (as MojaFirmaForm's pictures do);
+    ''' imgHeader_ImageChanged / imgFooter_ImageChanged mark it for saving.
+    ''' </summary>
+    Private Sub Slika_Click(sender As Object, e As EventArgs) Handles imgHeader.Click, imgFooter.Click
+        If TypeOf e Is MouseEventArgs AndAlso CType(e, MouseEventArgs).Button <> MouseButtons.Left Then Exit Sub
+        Using ofd As New OpenFileDialog
+            ofd.Filter = "Slike|*.jpg;*.jpeg;*.png;*.bmp;*.gif"
+            If ofd.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+            CType(sender, DevExpress.XtraEditors.PictureEdit).Image = Image.FromFile(ofd.FileName)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The link under a picture saves the changed header or footer picture of the warehouse where classSklad.LoadImages
+    ''' reads it back and the printed documents take the warehouse's logo (classSklad.PutSlikeSkladista), in the firm's
+    ''' image format, as MojaFirmaForm saves the firm's; an emptied picture is deleted. A warehouse not yet saved has
+    ''' no number to keep it under.
+    ''' </summary>
+    Private Sub SnimiSliku(ByVal JeLiHeader As Boolean)
+        If Not If(JeLiHeader, bSlikaHeaderPromjenjena, bSlikaFooterPromjenjena) OrElse lblIDSkladista.Text = "" Then Exit Sub
+        Dim put As String = classSklad.PutSlikeSkladista(CInt(lblIDSkladista.Text), JeLiHeader)
+        Dim slika As Image = If(JeLiHeader, imgHeader, imgFooter).Image
+        If slika Is Nothing Then
+            If IO.File.Exists(put) Then IO.File.Delete(put)
+        Else
+            slika.Save(put, If(GetFirma.ImageExtenzija = ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg, System.Drawing.Imaging.ImageFormat.Png))
+        End If
+        If JeLiHeader Then
+            bSlikaHeaderPromjenjena = False
+        Else
+            bSlikaFooterPromjenjena = False
+        End If
+        Sviraj("STAVKA")
+    End Sub
+
+    Private Sub lblHeaderPicture_Click(sender As Object, e As EventArgs) Handles lblHeaderPicture.Click
+        SnimiSliku(True)
+    End Sub
+
+    Private Sub lblFooterPicture_Click(sender As Object, e As EventArgs) Handles lblFooterPicture.Click
+        SnimiSliku(False)
+    End Sub
+
     ''' <summary>Saves the warehouse (Snimi_Sklad) and shows the list as the server now has it.</summary>
     Private Sub Snimi()
         If txtNazivSkladista.Text.Trim = "" Then

@@ -9,9 +9,7 @@ Partial Public Class classSklad
     ''' extension) and hands it to the form's RefreshSlikaThreadEnd; no file gives no picture.
     ''' </summary>
     Public Sub LoadImages()
-        Dim put As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments
-        If Not put.EndsWith(IO.Path.DirectorySeparatorChar) Then put &= IO.Path.DirectorySeparatorChar
-        Dim ime As String = put & gFirmaGUID.Substring(0, 10) & If(_jeLiHeader, "_H_", "_F_") & myIDSklad & GetFirma.ImageExtenzija
+        Dim ime As String = PutSlikeSkladista(myIDSklad, _jeLiHeader)
         Dim poruka As String = ""
         Dim ms As IO.MemoryStream = Nothing
         Try
@@ -24,6 +22,16 @@ Partial Public Class classSklad
         Catch ex As ObjectDisposedException
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Where a warehouse's header or footer picture is kept (My Documents, the first 10 characters of the firm GUID,
+    ''' "_H_" or "_F_", the warehouse, the firm's image extension): LoadImages reads it, SkladForm saves it.
+    ''' </summary>
+    Friend Shared Function PutSlikeSkladista(ByVal IDSklad As Integer, ByVal JeLiHeader As Boolean) As String
+        Dim put As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments
+        If Not put.EndsWith(IO.Path.DirectorySeparatorChar) Then put &= IO.Path.DirectorySeparatorChar
+        Return put & gFirmaGUID.Substring(0, 10) & If(JeLiHeader, "_H_", "_F_") & IDSklad & GetFirma.ImageExtenzija
+    End Function
 
     ''' <summary>
     ''' The input VAT account proposed for a supplier's document in the warehouse: for a domestic

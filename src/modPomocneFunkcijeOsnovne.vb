@@ -518,8 +518,9 @@ Partial Module modPomocneFunkcije
                         Dim tip As Type = p.PropertyType
                         If tip.IsGenericType AndAlso tip.GetGenericTypeDefinition Is GetType(Nullable(Of )) Then tip = Nullable.GetUnderlyingType(tip)
                         ' A value read from a row (np.Item("NP_ID")) is an Object: the column takes the value's type, as a
-                        ' column of Object type does not go through a service call (its xsi:type attribute breaks the message).
-                        If tip Is GetType(Object) AndAlso p.GetValue(stavka, Nothing) IsNot Nothing Then tip = p.GetValue(stavka, Nothing).GetType
+                        ' column of Object type does not go through a service call (its xsi:type attribute breaks the message);
+                        ' an empty value (DBNull) names no type, and the column stays Object.
+                        If tip Is GetType(Object) AndAlso p.GetValue(stavka, Nothing) IsNot Nothing AndAlso Not IsDBNull(p.GetValue(stavka, Nothing)) Then tip = p.GetValue(stavka, Nothing).GetType
                         dt.Columns.Add(p.Name, tip)
                     Next
                 End If

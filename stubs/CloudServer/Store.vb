@@ -208,7 +208,7 @@ Partial Public Class Store
             SyncLock _lock
                 Dim ds = Kept(firma, "Robno", True)
                 Dim zag = NajveciId(ds) + 1
-                RobnaTabela(ds, "tblRMZag").Rows.Add(zag)
+                ZaglavljeRacunaKase(ds, ulaz, zag)
                 Dim stavke = RobnaTabela(ds, "tblRMSta")
                 If ulaz("dtSta") IsNot Nothing Then
                     For Each r As DataRow In CType(ulaz("dtSta"), DataTable).Rows

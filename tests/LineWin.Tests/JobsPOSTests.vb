@@ -25,7 +25,7 @@ Public Class JobsPOSTests
     ' the store (warehouse 2, retail, with its till row), the user's right on it, the walk-in buyer K0 and the firm
     ' that names it, cash as the retail payment, two articles with prices in the store, and till 1 of store 2, which
     ' gives a notice for an unknown code; written as the server's seed (rows only).
-    Private Shared Function Podaci() As String
+    Friend Shared Function Podaci() As String
         Dim folder = Path.Combine(Path.GetTempPath(), "JobsPOS_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Path.Combine(folder, Prijava.DemoFirma))
         Dim pisi = Sub(porodica As String, tabela As String, kolone As String(), redovi As Object()())
@@ -63,7 +63,7 @@ Public Class JobsPOSTests
 
     ' The code lists and the documents' structure the program's start loads, then the firm and this machine's till (InicijalizacijaPosKase reads
     ' the store and till numbers that the till's parameters keep in the registry).
-    Private Shared Sub Ucitaj()
+    Friend Shared Sub Ucitaj()
         classSklad.QueueSklad(1)
         classSklad.QueueSkladUserRights(1)
         classSklad.QueueSkladPOS(1)
@@ -82,12 +82,12 @@ Public Class JobsPOSTests
     End Sub
 
     ' The screen's Load as Windows Forms raises it when the (here hidden) main window shows its MDI child.
-    Private Shared Sub Ucitana(ByVal forma As Form)
+    Friend Shared Sub Ucitana(ByVal forma As Form)
         GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(forma, New Object() {EventArgs.Empty})
     End Sub
 
     ' A field as a person fills it: the text, then leaving the field (Validating, Validated).
-    Private Shared Sub Unesi(ByVal polje As Control, ByVal tekst As String)
+    Friend Shared Sub Unesi(ByVal polje As Control, ByVal tekst As String)
         polje.Text = tekst
         Dim e As New System.ComponentModel.CancelEventArgs()
         GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(polje, New Object() {e})
@@ -112,7 +112,7 @@ Public Class JobsPOSTests
         Return teksti
     End Function
 
-    Private Shared Function Polje(Of T)(ByVal f As Object, ByVal ime As String) As T
+    Friend Shared Function Polje(Of T)(ByVal f As Object, ByVal ime As String) As T
         Return CType(f.GetType().GetField(ime, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), T)
     End Function
 
