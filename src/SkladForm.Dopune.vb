@@ -27,6 +27,16 @@ Partial Public Class SkladForm
         txtPartnerZaBodove.Enabled = ceKuponZaBodove.Checked
     End Sub
 
+    ''' <summary>The help chapter of the kind of warehouse the list shows (wholesale, retail shops, production).</summary>
+    Private Sub SkladForm_HelpButtonClicked(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.HelpButtonClicked
+        Select Case VrstaSkladista
+            Case 2 : HelpPoziv(PoglavljeHelpa.Maloprodaja_DefiniranjeProdavnica)
+            Case 3 : HelpPoziv(PoglavljeHelpa.Proizvodnja_DefiniranjeSkladista)
+            Case Else : HelpPoziv(PoglavljeHelpa.Veleprodaja_DefiniranjeSkladista)
+        End Select
+        e.Cancel = True
+    End Sub
+
     ''' <summary>The list, with the title and firm that PrintableComponent1_CreateReportHeaderArea draws.</summary>
     ''' <summary>While the editor is shown (LockBasicWindow) this button saves the warehouse.</summary>
     Private Sub btnPrintaj_Click(sender As Object, e As EventArgs) Handles btnPrintaj.Click

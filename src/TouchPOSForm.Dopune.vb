@@ -362,6 +362,37 @@ Partial Public Class TouchPOSForm
         If e.Button <> MouseButtons.Left OrElse CView.FocusedRowHandle < 0 Then Exit Sub
         DodajStavku(NullToPrazno(CView.GetFocusedRowCellValue(colART_SIFRA)), "", 1D, 0D)
     End Sub
+
+    ''' <summary>The articles' card pictures fetched so far, by code (Nothing for an article without one).</summary>
+    Private slikeArtikala As New Dictionary(Of String, Image)
+
+    ''' <summary>
+    ''' The article card's picture (the unbound Image column): the small touch-screen picture that ArtikliForm and
+    ''' FUCjenovnikForm keep for each article as its code plus "_TS" in the document manager's Artikli folder (where
+    ''' classLoadImage fetches the plain one); each article's is fetched once, and none offline.
+    ''' </summary>
+    Private Sub CView_CustomUnboundColumnData(sender As Object, e As DevExpress.XtraGrid.Views.Base.CustomColumnDataEventArgs) Handles CView.CustomUnboundColumnData
+        If Not e.IsGetData OrElse e.Column IsNot colImage OrElse gOnlineOffLine <> 1 Then Exit Sub
+        Dim Sifra As String = NullToPrazno(CType(GCArtikli.DataSource, DataView)(e.ListSourceRowIndex)("ART_SIFRA"))
+        If Not slikeArtikala.ContainsKey(Sifra) Then
+            Dim slika As Image = Nothing
+            Dim myService As New CloudDocumentManager.CloudDocumentManagerClient
+            myService.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+            myService.ClientCredentials.UserName.Password = gAutoLoginPassword
+            myService.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudDocumentManager"))
+            Dim retError As String = ""
+            Try
+                Dim bajtovi As Byte() = myService.DownloadDocument(gFirmaGUID, "Artikli\" & Sifra & "_TS" & GetFirma().ImageExtenzija, retError)
+                myService.Close()
+                If retError = "" AndAlso bajtovi IsNot Nothing AndAlso bajtovi.Length > 0 Then slika = Image.FromStream(New IO.MemoryStream(bajtovi))
+            Catch ex As Exception
+                myService.Abort()
+                GlobalServiceMessage("TouchPOSForm-CView_CustomUnboundColumnData", ex.ToString)
+            End Try
+            slikeArtikala(Sifra) = slika
+        End If
+        e.Value = slikeArtikala(Sifra)
+    End Sub
 #End Region
 
 End Class
