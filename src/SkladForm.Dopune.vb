@@ -27,6 +27,16 @@ Partial Public Class SkladForm
         txtPartnerZaBodove.Enabled = ceKuponZaBodove.Checked
     End Sub
 
+    ''' <summary>The help chapter of the kind of warehouse the list shows (wholesale, retail shops, production).</summary>
+    Private Sub SkladForm_HelpButtonClicked(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.HelpButtonClicked
+        Select Case VrstaSkladista
+            Case 2 : HelpPoziv(PoglavljeHelpa.Maloprodaja_DefiniranjeProdavnica)
+            Case 3 : HelpPoziv(PoglavljeHelpa.Proizvodnja_DefiniranjeSkladista)
+            Case Else : HelpPoziv(PoglavljeHelpa.Veleprodaja_DefiniranjeSkladista)
+        End Select
+        e.Cancel = True
+    End Sub
+
     ''' <summary>The list, with the title and firm that PrintableComponent1_CreateReportHeaderArea draws.</summary>
     ''' <summary>While the editor is shown (LockBasicWindow) this button saves the warehouse.</summary>
     Private Sub btnPrintaj_Click(sender As Object, e As EventArgs) Handles btnPrintaj.Click
@@ -156,6 +166,50 @@ Partial Public Class SkladForm
         GCprava.DataSource = dvPrava
         RefreshSlikaThreadStart()
         isNew = False
+    End Sub
+
+    ''' <summary>
+    ''' A click on the header or footer picture picks the picture from a file (as MojaFirmaForm's pictures do);
+    ''' imgHeader_ImageChanged / imgFooter_ImageChanged mark it for saving.
+    ''' </summary>
+    Private Sub Slika_Click(sender As Object, e As EventArgs) Handles imgHeader.Click, imgFooter.Click
+        If TypeOf e Is MouseEventArgs AndAlso CType(e, MouseEventArgs).Button <> MouseButtons.Left Then Exit Sub
+        Using ofd As New OpenFileDialog
+            ofd.Filter = "Slike|*.jpg;*.jpeg;*.png;*.bmp;*.gif"
+            If ofd.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+            CType(sender, DevExpress.XtraEditors.PictureEdit).Image = Image.FromFile(ofd.FileName)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The link under a picture saves the changed header or footer picture of the warehouse where classSklad.LoadImages
+    ''' reads it back and the printed documents take the warehouse's logo (classSklad.PutSlikeSkladista), in the firm's
+    ''' image format, as MojaFirmaForm saves the firm's; an emptied picture is deleted. A warehouse not yet saved has
+    ''' no number to keep it under.
+    ''' </summary>
+    Private Sub SnimiSliku(ByVal JeLiHeader As Boolean)
+        If Not If(JeLiHeader, bSlikaHeaderPromjenjena, bSlikaFooterPromjenjena) OrElse lblIDSkladista.Text = "" Then Exit Sub
+        Dim put As String = classSklad.PutSlikeSkladista(CInt(lblIDSkladista.Text), JeLiHeader)
+        Dim slika As Image = If(JeLiHeader, imgHeader, imgFooter).Image
+        If slika Is Nothing Then
+            If IO.File.Exists(put) Then IO.File.Delete(put)
+        Else
+            slika.Save(put, If(GetFirma.ImageExtenzija = ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg, System.Drawing.Imaging.ImageFormat.Png))
+        End If
+        If JeLiHeader Then
+            bSlikaHeaderPromjenjena = False
+        Else
+            bSlikaFooterPromjenjena = False
+        End If
+        Sviraj("STAVKA")
+    End Sub
+
+    Private Sub lblHeaderPicture_Click(sender As Object, e As EventArgs) Handles lblHeaderPicture.Click
+        SnimiSliku(True)
+    End Sub
+
+    Private Sub lblFooterPicture_Click(sender As Object, e As EventArgs) Handles lblFooterPicture.Click
+        SnimiSliku(False)
     End Sub
 
     ''' <summary>Saves the warehouse (Snimi_Sklad) and shows the list as the server now has it.</summary>
