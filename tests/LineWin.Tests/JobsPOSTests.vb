@@ -128,6 +128,8 @@ Public Class JobsPOSTests
         Assert.Equal(0, ZatvoriPoruke(AddressOf Ucitaj))
         Using f As New MainForm
             Dim sk = Otvori(Of SkladForm)(f, f.rpMP, f.btnMPDefinicijaSkladista)
+            ' The screen's picture thread (classSklad.LoadImages) Invokes it: its handle is made first.
+            Dim hs = sk.Handle
             Assert.Equal(0, ZatvoriPoruke(Sub() Ucitana(sk)))
             Assert.Equal(1, sk.GView.RowCount)
             Klik(sk.btnNovi)
@@ -144,6 +146,7 @@ Public Class JobsPOSTests
             sk.Close()
 
             Dim ponovo = Otvori(Of SkladForm)(f, f.rpMP, f.btnMPDefinicijaSkladista)
+            Dim hp = ponovo.Handle
             Ucitana(ponovo)
             Dim nazivi = Enumerable.Range(0, ponovo.GView.RowCount).Select(Function(i) CStr(ponovo.GView.GetRowCellValue(i, ponovo.colSKL_NAZIV))).ToList()
             Assert.Equal({"Prodavnica 1", "Prodavnica 2", "Prodavnica 3"}, nazivi)
