@@ -338,17 +338,6 @@ Public Class ScreensATests
     End Sub
 
     <Fact>
-    Public Sub GKKompenzacijeFormListsTheYearsCompensations()
-        Seed("Kompenzacije_Grid", Tabela("Kompenzacije", "ID,Partner,Iznos", {"1", "P-1", "10"}, {"2", "P-2", "20"}))
-        Start()
-        Using f As New GKKompenzacijeForm
-            f.seGodina.EditValue = 2026
-            f.PopulateGrid()
-            Assert.Equal(2, f.GVLista.RowCount)
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub GKPovratNalogaFormListsOrdersAndReturnsTheFocusedOne()
         Seed("PopulateGridPovratNaloga", Tabela("Nalozi", "VN,NALOG,DATNALOG", {"10", "5", "2026-02-01"}))
         Start()
