@@ -63,12 +63,23 @@ Public Class ReplyHeadersBehavior
             Me.reply = reply
         End Sub
 
+        ''' <summary>
+        ''' Mono compiles an operation's XML serializer at its first message, and two threads compiling at once crashed
+        ''' the runtime (SIGSEGV in TempAssembly, seen in test runs): one message is written or read at a time.
+        ''' </summary>
+        Private Shared ReadOnly jedanPoJedan As New Object
+
         Public Function SerializeRequest(ByVal messageVersion As MessageVersion, ByVal parameters() As Object) As Message Implements IClientMessageFormatter.SerializeRequest
-            Return inner.SerializeRequest(messageVersion, parameters)
+            SyncLock jedanPoJedan
+                Return inner.SerializeRequest(messageVersion, parameters)
+            End SyncLock
         End Function
 
         Public Function DeserializeReply(ByVal message As Message, ByVal parameters() As Object) As Object Implements IClientMessageFormatter.DeserializeReply
-            Dim result As Object = inner.DeserializeReply(message, parameters)
+            Dim result As Object
+            SyncLock jedanPoJedan
+                result = inner.DeserializeReply(message, parameters)
+            End SyncLock
             If result Is Nothing Then Return result
             ' Each header member is read as the element it was written as: its name and namespace
             ' from the contract, its content by the member's type (DataTable, DataSet, String, ...).
