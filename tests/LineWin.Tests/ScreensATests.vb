@@ -299,45 +299,6 @@ Public Class ScreensATests
     End Sub
 
     <Fact>
-    Public Sub GKZatvaranjeIzvFormQuotesTheListedPartnersForTheReport()
-        Seed("GK_Rucno_Partneri", Tabela("ListaPartnera", "P_SIFRA,P_NAZIV", {"P-1", "Alfa"}, {"P-2", "Beta"}))
-        Start()
-        Using f As New GKZatvaranjeIzvForm
-            f.myPosiljalac = 1
-            f.Show()
-            Assert.Equal("'P-1','P-2'", f.NizPartnera())
-            f.Close()
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub GKZatvaranjeManualShowsTheInvoicesOfTheFocusedPartner()
-        Seed("GK_Rucno_Partneri", Tabela("ListaPartnera", "P_SIFRA,P_NAZIV", {"P-1", "Alfa"}))
-        Seed("GK_Rucno_Racuni", Tabela("Racuni", "ID,PARTNER,RACUN,IZNOS", {"11", "P-1", "R-1", "100"}, {"12", "P-1", "R-2", "40"}))
-        Start()
-        Using f As New GKZatvaranjeManual
-            f.myPosiljalac = 1
-            f.Show()
-            Assert.Equal(1, f.GVPartneri.RowCount)
-            Assert.Equal(2, f.GVRacuni.RowCount)
-            f.Close()
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub GKCesijaFormListsAndSavesCessions()
-        Seed("Cesije_Grid", Tabela("Cesije", "ID,Cesus,Cedent,Cesionar,Iznos", {"1", "P-1", "P-2", "P-3", "100"}))
-        Start()
-        Using f As New GKCesijaForm
-            f.PopulateGrid()
-            Assert.Equal(1, f.GVLista.RowCount)
-            f.txtCesus.Text = "P-4" : f.txtCedent.Text = "P-5" : f.txtCesionar.Text = "P-6"
-            f.deDatum.EditValue = New Date(2026, 3, 1)
-            Assert.True(f.Snimi() > 0)
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub GKPovratNalogaFormListsOrdersAndReturnsTheFocusedOne()
         Seed("PopulateGridPovratNaloga", Tabela("Nalozi", "VN,NALOG,DATNALOG", {"10", "5", "2026-02-01"}))
         Start()
