@@ -743,12 +743,16 @@ Partial Public Class FaktureForm
     ''' (Move), KalkulacijeForm's rule for its headers; the warehouse tree (TLV) allows a drop, but no code of the program
     ''' handles a drop on it.
     ''' </summary>
+    Friend Shared Sub PrevuciZaglavlje(ByVal view As DevExpress.XtraGrid.Views.Grid.GridView, ByVal hit As DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitInfo, ByVal e As MouseEventArgs)
+        If hit Is Nothing OrElse e.Button <> MouseButtons.Left Then Exit Sub
+        Dim rectSelected As New Rectangle(New Point(hit.HitPoint.X - SystemInformation.DragSize.Width \ 2, hit.HitPoint.Y - SystemInformation.DragSize.Height \ 2), SystemInformation.DragSize)
+        If rectSelected.Contains(New Point(e.X, e.Y)) OrElse Not (hit.InRow Or hit.HitTest = DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitTest.RowIndicator) Then Exit Sub
+        Dim red As DataRow = view.GetDataRow(hit.RowHandle)
+        If red IsNot Nothing Then view.GridControl.DoDragDrop(CStr(red("RMZ_ID")) & "|" & CStr(red("RMZ_SKLADISTE")), DragDropEffects.Move)
+    End Sub
+
     Private Sub GVZag_MouseMove(sender As Object, e As MouseEventArgs) Handles GVZag.MouseMove
-        If dragHitInfo Is Nothing OrElse e.Button <> MouseButtons.Left Then Exit Sub
-        Dim rectSelected As New Rectangle(New Point(dragHitInfo.HitPoint.X - SystemInformation.DragSize.Width \ 2, dragHitInfo.HitPoint.Y - SystemInformation.DragSize.Height \ 2), SystemInformation.DragSize)
-        If rectSelected.Contains(New Point(e.X, e.Y)) OrElse Not (dragHitInfo.InRow Or dragHitInfo.HitTest = DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitTest.RowIndicator) Then Exit Sub
-        Dim red As DataRow = GVZag.GetDataRow(dragHitInfo.RowHandle)
-        If red IsNot Nothing Then GCZag.DoDragDrop(CStr(red("RMZ_ID")) & "|" & CStr(red("RMZ_SKLADISTE")), DragDropEffects.Move)
+        PrevuciZaglavlje(GVZag, dragHitInfo, e)
     End Sub
 
     Private Sub TLV_FocusedNodeChanged(sender As Object, e As DevExpress.XtraTreeList.FocusedNodeChangedEventArgs) Handles TLV.FocusedNodeChanged

@@ -83,17 +83,9 @@ Partial Public Class FaktureSchedule
         If sender Is GVZag AndAlso e.Button = MouseButtons.Left Then dragHitInfo = GVZag.CalcHitInfo(New Point(e.X, e.Y))
     End Sub
 
-    ''' <summary>
-    ''' Dragging a header row (or its indicator) beyond the system's drag size carries the invoice as "RMZ_ID|RMZ_SKLADISTE"
-    ''' (Move), KalkulacijeForm's rule for its headers; the warehouse tree (TLV) allows a drop, but no code of the program
-    ''' handles a drop on it.
-    ''' </summary>
+    ''' <summary>A header row dragged as on FaktureForm (FaktureForm.PrevuciZaglavlje).</summary>
     Private Sub GVZag_MouseMove(sender As Object, e As MouseEventArgs) Handles GVZag.MouseMove
-        If dragHitInfo Is Nothing OrElse e.Button <> MouseButtons.Left Then Exit Sub
-        Dim rectSelected As New Rectangle(New Point(dragHitInfo.HitPoint.X - SystemInformation.DragSize.Width \ 2, dragHitInfo.HitPoint.Y - SystemInformation.DragSize.Height \ 2), SystemInformation.DragSize)
-        If rectSelected.Contains(New Point(e.X, e.Y)) OrElse Not (dragHitInfo.InRow Or dragHitInfo.HitTest = DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitTest.RowIndicator) Then Exit Sub
-        Dim red As DataRow = GVZag.GetDataRow(dragHitInfo.RowHandle)
-        If red IsNot Nothing Then GCZag.DoDragDrop(CStr(red("RMZ_ID")) & "|" & CStr(red("RMZ_SKLADISTE")), DragDropEffects.Move)
+        FaktureForm.PrevuciZaglavlje(GVZag, dragHitInfo, e)
     End Sub
 #End Region
 
