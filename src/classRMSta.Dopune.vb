@@ -27,8 +27,9 @@ Partial Public Class classRMSta
             tekst = client.Artikal_ZadnjaProdaja(gFirmaGUID, Skladiste, NullToPrazno(Partner), P03_RMS_SIFRA, New Guid(GetUser.UserID), gK, gZ, P01_RMS_ID)
             client.Close()
         Catch ex As Exception
-            client.Abort()
             tekst = ex.Message
+            ' Mono's Abort of a client whose channel factory failed while opening throws again (on a worker thread).
+            Try : client.Abort() : Catch : End Try
         End Try
         Return NullToPrazno(tekst)
     End Function

@@ -98,6 +98,7 @@ Public Class Events5Tests
             Dim prvi = CInt(s.GVZag.GetFocusedRowCellValue(s.colID))
             Dim izlaz = Function(id As Integer) classRMSta.PopulateGridStaFakt(id).Rows.Cast(Of DataRow)().Sum(Function(r) CDec(r("RMS_IZLAZ")))
             Assert.True(SacekajDok(Function() classRMSta.PopulateGridStaFakt(prvi).Rows.Count = 2))
+            Assert.True(SacekajStavke(s.GVSta))
             Dim n = 1
             For Each par In {Tuple.Create(s.cm_kopiranje, 5D, ""), Tuple.Create(s.cm_KreirajStornoDok, -5D, "BF-7")}
                 s.GVZag.FocusedRowHandle = s.GVZag.LocateByValue(0, s.colID, prvi)

@@ -293,7 +293,7 @@ Public Class JobsFU2Tests
             Klik(s.btnSnimiSta)
         Next
         Assert.True(SacekajDok(Function() classRMSta.PopulateGridStaFakt(id).Rows.Count = 2))
-        Sacekaj(10)
+        Assert.True(SacekajStavke(s.GVSta))
         s.Close()
 
         Dim a = JobsKnjizenjeTests.Pokreni(Of ALServisStornoAvansneFakture)(f, f.rpFU, f.btnFUServisStronoAvansneFakture)

@@ -105,6 +105,7 @@ Public Class JobsFUTests
                 Next
                 Dim id = CInt(s.GVZag.GetFocusedRowCellValue(s.colID))
                 Assert.True(SacekajDok(Function() classRMSta.PopulateGridStaFakt(id).Rows.Count = 2))
+                Assert.True(SacekajStavke(s.GVSta))
                 s.Close()
 
                 Dim ponovo = Pokreni(Of FUFaktureForm)(f, f.rpFU, par.Item1)

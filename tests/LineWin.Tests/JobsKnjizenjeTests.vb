@@ -174,7 +174,7 @@ Public Class JobsKnjizenjeTests
             Dim id = CInt(s.GVZag.GetFocusedRowCellValue(s.colID))
             Assert.True(SacekajDok(Function() classRMSta.PopulateGridStaFakt(id).Rows.Count = 2))
             ' The screen's own answers of the line saves come back to it before it closes.
-            Sacekaj(10)
+            Assert.True(SacekajStavke(s.GVSta))
             ' The saved invoice as the list shows it on the next opening, its lines read: now it can be posted.
             s.Close()
             s = Pokreni(Of FUFaktureForm)(f, f.rpFU, f.btnFaktureUsluga)

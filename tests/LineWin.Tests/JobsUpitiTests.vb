@@ -221,6 +221,7 @@ Public Class JobsUpitiTests
             Next
             Dim id = CInt(s.GVZag.GetFocusedRowCellValue(s.colID))
             Assert.True(SacekajDok(Function() classRMSta.PopulateGridStaFakt(id).Rows.Count = 2))
+            Assert.True(SacekajStavke(s.GVSta))
             ZatvoriPoruke(Sub() s.Close())
         End Using
     End Sub

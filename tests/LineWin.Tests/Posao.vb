@@ -46,6 +46,12 @@ Public Module Posao
         Return uslov()
     End Function
 
+    ''' <summary>Waits until the screen has heard the answer of each line's background save (the line's temporary negative id
+    ''' replaced by the server's): a screen closed before that is Invoked by the save's thread after it is gone.</summary>
+    Public Function SacekajStavke(ByVal gv As DevExpress.XtraGrid.Views.Grid.GridView) As Boolean
+        Return SacekajDok(Function() Enumerable.Range(0, gv.RowCount).All(Function(i) CInt(gv.GetRowCellValue(i, "RMS_ID")) > 0))
+    End Function
+
     Public Sub Sacekaj(Optional ByVal desetinke As Integer = 30)
         For i = 1 To desetinke
             Application.DoEvents()
