@@ -10,7 +10,8 @@
 ' contributions and the deduction, the cash the net plus the allowances less the deductions. The payroll statistics
 ' (per line, per base, per allowance, per deduction) and the lookup of bases and allowances come from the same rows;
 ' the statistics' saved pivot definitions (CloudCommon Statistika_*) are kept by name and module; the attendance's entries
-' (Evidencija_*) are kept as sent and listed by period, department and worker.
+' (Evidencija_*) are kept as sent and listed by period, department and worker; the daily fill-in tops each worker's day
+' up to the hours sent, and the new time sheet (TimeSheet_Novi) gives them by worker and day in the time sheet's columns.
 Partial Public Class Store
 
     Private Shared ReadOnly PlaceOperacije As String() = {"SnimiObracun", "PopulateGridSta", "LoadSta", "SnimiStavku", "BrisiStavku", "BrisiMultiStavke", "BrisiObracun",
@@ -111,7 +112,7 @@ Partial Public Class Store
     ''' <summary>The answer of one of PlaceOperacije (SolreRel); Nothing for any other operation.</summary>
     Private Function Place(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
         If op.Contract = "ICloudCommon" AndAlso {"Statistika_Snimi", "Statistika_Combo", "Statistika_Load", "Statistika_BrisiDefiniciju"}.Contains(op.Name) Then Return StatistikaDefinicije(op, firma, ulaz)
-        If op.Contract = "ISolreRel" AndAlso {"Evidencija_Snimi", "Evidencija_Load", "Evidencija_Brisi", "Evidencija_PopulatePeriod", "Evidencija_PopulateOdjel", "Evidencija_PopulateZaposleni", "Evidencija_PopulateCBORadnici", "Evidencija_PopulateGrid"}.Contains(op.Name) Then Return Evidencija(op, firma, ulaz)
+        If op.Contract = "ISolreRel" AndAlso {"Evidencija_Snimi", "Evidencija_Load", "Evidencija_Brisi", "Evidencija_PopulatePeriod", "Evidencija_PopulateOdjel", "Evidencija_PopulateZaposleni", "Evidencija_PopulateCBORadnici", "Evidencija_PopulateGrid", "Evidencija_DopuniSateDnevne", "TimeSheet_Novi"}.Contains(op.Name) Then Return Evidencija(op, firma, ulaz)
         If op.Contract <> "ISolreRel" OrElse Not PlaceOperacije.Contains(op.Name) Then Return Nothing
         Dim gotovo = New Dictionary(Of String, Object) From {{"", True}, {"sMessage", ""}}
         SyncLock _lock
@@ -398,6 +399,26 @@ Partial Public Class Store
                         odgovor.Tables(0).ImportRow(r)
                     Next
                     Return New Dictionary(Of String, Object) From {{"", odgovor}}
+                Case "Evidencija_DopuniSateDnevne"
+                    ' Each worker still employed on the day gets, on every day of the month (Vrsta 1) or on the day sent
+                    ' (Vrsta 2), an entry of the kind of work sent for what his entries of that day lack of the hours sent;
+                    ' the note, the time sheet's column (EV_RBR) and its text (EV_OPIS) as sent. Who reports or verifies
+                    ' is not sent: the entries keep neither.
+                    Dim godina = CInt(ulaz("Godina")), mjesec = CInt(ulaz("Mjesec")), sati = CDec(ulaz("Sati"))
+                    Dim dani = If(CShort(ulaz("Vrsta")) = 2S, {CDate(ulaz("SingleDatum")).Date},
+                                  Enumerable.Range(1, Date.DaysInMonth(godina, mjesec - 800)).Select(Function(d) New Date(godina, mjesec - 800, d)).ToArray())
+                    For Each dan In dani
+                        For Each p In radnici.OrderBy(Function(x) Convert.ToString(x("P_SIFRA")))
+                            If p.Table.Columns.Contains("P_OTISAO") AndAlso TypeOf p("P_OTISAO") Is Date AndAlso CDate(p("P_OTISAO")) < dan Then Continue For
+                            Dim ima = t.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("EV_RADNIKID")) = Convert.ToString(p("P_SIFRA")) AndAlso TypeOf x("EV_DATUM") Is Date AndAlso CDate(x("EV_DATUM")).Date = dan).Sum(Function(x) SSIznos(x, "EV_SATI"))
+                            If ima >= sati Then Continue For
+                            t.Rows.Add(t.Rows.Cast(Of DataRow)().Select(Function(x) CInt(x("EV_ID"))).DefaultIfEmpty(0).Max() + 1, CShort(godina), CShort(mjesec), CShort(ulaz("Dio")), p("P_SIFRA"), CInt(ulaz("VrstaRadaID")), sati - ima,
+                                       DBNull.Value, DBNull.Value, dan, ulaz("Napomena"), ulaz("Kolona"), ulaz("Tekst"))
+                        Next
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", ""}}
+                Case "TimeSheet_Novi"
+                    Return New Dictionary(Of String, Object) From {{"", EvidencijaNova(t, Function(x) naziv(x), ulaz)}, {"sMessage", ""}}
                 Case "Evidencija_PopulatePeriod"
                     Dim odgovor = tablica("Period", {"EV_GODINA:S", "EV_MJESEC:S", "Mjesec", "EV_DIO:S"})
                     For Each g In t.Rows.Cast(Of DataRow)().GroupBy(Function(x) Tuple.Create(CShort(x("EV_GODINA")), CShort(x("EV_MJESEC")), CShort(x("EV_DIO")))).OrderBy(Function(x) x.Key.Item1).ThenBy(Function(x) x.Key.Item2).ThenBy(Function(x) x.Key.Item3)
@@ -439,6 +460,41 @@ Partial Public Class Store
                     Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
             End Select
         End SyncLock
+    End Function
+
+    ''' <summary>
+    ''' The new time sheet (SolreRel TimeSheet_Novi), in the columns of the program's DTEvidencijaNova (PlateDataSet): a row
+    ''' per worker and day of the period's entries (RBR the day); an entry's time sheet column (EV_RBR, as the entry's
+    ''' editor names them: 5 PREKID, 7 TERENSKI, 8 PRIPRAVNOST, 9 NEPRISUSTVO, 11-18 N11-N18) takes its hours, column 10
+    ''' (OSTALI) its text, one without a column the day's working time (UKUPNO); SATI all the day's hours; POCETAK and
+    ''' ZAVRSETAK the working time asked (Vrijeme, "08:00-16:00"), else that of the day's note when it is one.
+    ''' </summary>
+    Private Shared Function EvidencijaNova(t As DataTable, naziv As Func(Of Object, Object), ulaz As Dictionary(Of String, Object)) As DataSet
+        Dim odgovor As New DataSet("PlateDataSet")
+        Dim n = odgovor.Tables.Add("DTEvidencijaNova")
+        For Each k In {"MJESEC", "GODINA", "DIO", "IME", "RBR:I", "DATUM", "POCETAK", "ZAVRSETAK", "PREKID", "UKUPNO", "TERENSKI", "PRIPRAVNOST", "NEPRISUSTVO", "OSTALI", "SATI:D", "RADNIK", "N11", "N12", "N13", "N14", "N15", "N16", "N17", "N18"}
+            n.Columns.Add(k.Split(":"c)(0), If(k.EndsWith(":I"), GetType(Integer), If(k.EndsWith(":D"), GetType(Decimal), GetType(String))))
+        Next
+        Dim kolone As New Dictionary(Of String, String) From {{"5", "PREKID"}, {"7", "TERENSKI"}, {"8", "PRIPRAVNOST"}, {"9", "NEPRISUSTVO"}, {"10", "OSTALI"}, {"", "UKUPNO"}}
+        For i = 11 To 18
+            kolone.Add(CStr(i), "N" & i)
+        Next
+        Dim tekst = Function(d As Decimal) d.ToString("0.##", Globalization.CultureInfo.InvariantCulture)
+        Dim redovi = t.Rows.Cast(Of DataRow)().Where(Function(x) CInt(x("EV_GODINA")) = CInt(ulaz("GODINA")) AndAlso CInt(x("EV_MJESEC")) = CInt(ulaz("MJESEC")) AndAlso CInt(x("EV_DIO")) = CInt(ulaz("DIO")) AndAlso TypeOf x("EV_DATUM") Is Date)
+        For Each g In redovi.GroupBy(Function(x) Tuple.Create(Convert.ToString(x("EV_RADNIKID")), CDate(x("EV_DATUM")).Date)).OrderBy(Function(x) x.Key.Item1).ThenBy(Function(x) x.Key.Item2)
+            Dim r = n.NewRow()
+            r("MJESEC") = CStr(CInt(ulaz("MJESEC")) Mod 100) : r("GODINA") = CStr(ulaz("GODINA")) : r("DIO") = CStr(ulaz("DIO"))
+            r("RADNIK") = g.Key.Item1 : r("IME") = naziv(g.Key.Item1) : r("RBR") = g.Key.Item2.Day : r("DATUM") = g.Key.Item2.ToString("dd.MM.yyyy")
+            For Each k In g.GroupBy(Function(x) Convert.ToString(x("EV_RBR")).Trim())
+                If Not kolone.ContainsKey(k.Key) Then Continue For
+                r(kolone(k.Key)) = If(k.Key = "10", String.Join(", ", k.Select(Function(x) Convert.ToString(x("EV_OPIS")))), tekst(k.Sum(Function(x) SSIznos(x, "EV_SATI"))))
+            Next
+            r("SATI") = g.Sum(Function(x) SSIznos(x, "EV_SATI"))
+            Dim vrijeme = If(Convert.ToString(ulaz("Vrijeme")) <> "", Convert.ToString(ulaz("Vrijeme")), g.Select(Function(x) Convert.ToString(x("EV_NAPOMENA"))).FirstOrDefault(Function(x) Text.RegularExpressions.Regex.IsMatch(x, "^\d{1,2}:\d{2}-\d{1,2}:\d{2}$")))
+            If vrijeme IsNot Nothing Then r("POCETAK") = vrijeme.Split("-"c)(0) : r("ZAVRSETAK") = vrijeme.Split("-"c)(1)
+            n.Rows.Add(r)
+        Next
+        Return odgovor
     End Function
 
 End Class
