@@ -1169,14 +1169,14 @@ Public Class FrontDeskForm
 		MyStatusStavkeID = SC.SelectedAppointments.Item(0).CustomFields("StatusStavkeID").ToString
 
     Try
-      MyFirmaID = NullToNula(SC.SelectedAppointments.Item(0).CustomFields("FirmaID"))
+      MyFirmaID = NullToNesto(SC.SelectedAppointments.Item(0).CustomFields("FirmaID"), "0")
     Catch ex As Exception
       MyFirmaID = "0"
     End Try
 
 
-    ' The company checkout is sent only when FirmaID is not "0". The menu item itself appears when
-    ' FirmaID is not "".
+    ' The company checkout is sent only when FirmaID is not "0" (an empty company reads as "0"; the company is a partner
+    ' code, kept as text, not made a number). The menu item itself appears when FirmaID is not "".
     If ceSaUnassigned.Checked = False And MyStatusStavkeID = "2" And MyFirmaID <> "0" Then
 
 			Dim BL As New CloudHotel.CloudHotelClient

@@ -56,7 +56,7 @@ Public Class JobsHotel3Tests
     End Function
 
     ''' <summary>Right-clicks the scheduler at the point and gives the texts of the menu it shows, then closes it.</summary>
-    Private Shared Function StavkeMenija(ByVal sc As Control, ByVal tacka As Drawing.Point) As List(Of String)
+    Friend Shared Function StavkeMenija(ByVal sc As Control, ByVal tacka As Drawing.Point) As List(Of String)
         Pritisni(sc, tacka, MouseButtons.Right)
         Dim m = Menii()
         Dim tekstovi = m.SelectMany(Function(x) x.Items.Cast(Of ToolStripItem)()).Select(Function(i) i.Text).ToList()
@@ -65,7 +65,7 @@ Public Class JobsHotel3Tests
     End Function
 
     ''' <summary>Right-clicks the scheduler at the point and clicks the menu's item of the text (the menu closed first).</summary>
-    Private Shared Sub IzMenija(ByVal sc As Control, ByVal tacka As Drawing.Point, ByVal tekst As String)
+    Friend Shared Sub IzMenija(ByVal sc As Control, ByVal tacka As Drawing.Point, ByVal tekst As String)
         Pritisni(sc, tacka, MouseButtons.Right)
         Dim m = Menii()
         Dim stavka = m.SelectMany(Function(x) x.Items.Cast(Of ToolStripItem)()).First(Function(i) i.Text = tekst)
@@ -74,7 +74,7 @@ Public Class JobsHotel3Tests
     End Sub
 
     ''' <summary>The stay's appointment on the front desk (its id), or Nothing.</summary>
-    Private Shared Function Termin(ByVal fd As FrontDeskForm, ByVal id As Integer) As DataRow
+    Friend Shared Function Termin(ByVal fd As FrontDeskForm, ByVal id As Integer) As DataRow
         Return CType(fd.PosjeteStorage.Appointments.DataSource, DataTable).Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) CStr(r("MyStavkaID")) = id.ToString())
     End Function
 
@@ -84,7 +84,7 @@ Public Class JobsHotel3Tests
     End Function
 
     ''' <summary>The point of the stay's box on the front desk.</summary>
-    Private Shared Function NaBoravku(ByVal fd As FrontDeskForm, ByVal id As Integer) As Drawing.Point
+    Friend Shared Function NaBoravku(ByVal fd As FrontDeskForm, ByVal id As Integer) As Drawing.Point
         Return Tacka(fd.SC, Function() fd.SC.SelectedAppointments.Count > 0 AndAlso CStr(fd.SC.SelectedAppointments(0).CustomFields("StavkaID")) = id.ToString())
     End Function
 

@@ -1,0 +1,77 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports LineWin
+
+' The hotel's, real estate's and service's jobs left by the other Jobs classes (the front desk's check-out of a company and
+' of a group; the real estate recapitulation; the service's control report): started as JobsHotelTests starts them (its
+' seed, main window, property, rooms and stays), the ribbon click of MainForm opens the screen, and the stand-in cloud
+' server (stubs/CloudServer: Hotel.vb, Servis.vb) keeps and computes the answers.
+Public Class JobsHotel4Tests
+    Implements IDisposable
+
+    Private ReadOnly server As CloudServer.Server
+
+    Public Sub New()
+        gMyDocFolder = Dokumenti.Value & "\"
+        Prijavi()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, JobsHotelTests.Skladista(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+    End Sub
+
+    Private Shared ReadOnly Dokumenti As New Lazy(Of String)(Function()
+                                                                 Dim d = Path.Combine(Path.GetTempPath(), "JobsHotel4Docs")
+                                                                 If Directory.Exists(d) Then Directory.Delete(d, True)
+                                                                 Return d
+                                                             End Function)
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        JobsHotelTests.SacekajUcitavanja()
+        server.Stop()
+        GL_ROBNO = 0 : GL_PRO = 0 : GL_REAL = 0 : GL_BUILD = 0 : GL_SERVISI = 0 : GL_HOTEL = 0
+    End Sub
+
+    ' The front desk's check-out of a company and of a group: Ana in 101 for the company G2, Marko in 102 in the group
+    ' (event) "Sajam"; each stay's menu offers only its own of the two; the company's check-out leaves Marko checked in, the
+    ' group's then checks him out.
+    <Fact>
+    Public Sub HotelFrontDeskChecksOutTheStaysOfACompanyAndOfAGroup()
+        Using f = JobsHotelTests.Glavna()
+            JobsHotelTests.Hotel(f)
+            JobsHotelTests.TipoviKategorije(f)
+            JobsHotelTests.SobeHotela(f)
+            Dim ev = Otvori(Of EventsForm)(f, f.rpHOTEL, f.hotEvents)
+            Klik(ev.btnNovi)
+            ev.txtNaziv.Text = "Sajam"
+            ev.txtDoDat.EditValue = Today.AddDays(3)
+            Klik(ev.btnPrintaj)
+            ev.Close()
+            Dim ids As New List(Of Integer)
+            For i = 0 To 1
+                Dim w As PosjeteSingleWin = Nothing
+                ZatvoriPoruke(Sub() w = Otvori(Of PosjeteSingleWin)(f, f.rpHOTEL, f.hotCheckIn))
+                w.myCallBack = Sub(id, novi) ids.Add(CInt(id))
+                w.txtOsobaIme.Text = {"Ana Anic", "Marko Maric"}(i)
+                w.gboGost.EditValue = {"G1", "G2"}(i)
+                w.cboTip.EditValue = "DBL"
+                w.cboKat.EditValue = "LUX"
+                w.gboSoba.EditValue = CType(w.gboSoba.Properties.DataSource, DataTable).Rows(i)("VM")
+                w.gboUsluga.EditValue = "N1"
+                w.cboDrzava.EditValue = 1
+                If i = 0 Then w.gboFirma.EditValue = "G2" Else w.gboDogadjaj.EditValue = CType(w.gboDogadjaj.Properties.DataSource, DataTable).Rows(0)("VM")
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(w.btnSave)))
+            Next
+            Dim fd As FrontDeskForm = Nothing
+            ZatvoriPoruke(Sub() fd = JobsHotelTests.OtvoriStavku(Of FrontDeskForm)(f, f.rpHOTEL, f.hotFrontDesk))
+            Dim firma = LR(1253, -1) & " Firma", grupa = LR(1253, -1) & " " & LR(341, -1)
+            Dim ana = JobsHotel3Tests.StavkeMenija(fd.SC, JobsHotel3Tests.NaBoravku(fd, ids(0)))
+            Dim marko = JobsHotel3Tests.StavkeMenija(fd.SC, JobsHotel3Tests.NaBoravku(fd, ids(1)))
+            Assert.Equal({True, False, False, True}, {ana.Contains(firma), ana.Contains(grupa), marko.Contains(firma), marko.Contains(grupa)})
+            Assert.Equal(0, ZatvoriPoruke(Sub() JobsHotel3Tests.IzMenija(fd.SC, JobsHotel3Tests.NaBoravku(fd, ids(0)), firma)))
+            Assert.Equal({"3", "2"}, ids.Select(Function(id) CStr(JobsHotel3Tests.Termin(fd, id)("MyStatusStavkeID"))))
+            Assert.Equal(0, ZatvoriPoruke(Sub() JobsHotel3Tests.IzMenija(fd.SC, JobsHotel3Tests.NaBoravku(fd, ids(1)), grupa)))
+            Assert.Equal({"3", "3"}, ids.Select(Function(id) CStr(JobsHotel3Tests.Termin(fd, id)("MyStatusStavkeID"))))
+            fd.Close()
+        End Using
+    End Sub
+
+End Class
