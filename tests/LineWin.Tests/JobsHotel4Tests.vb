@@ -74,4 +74,33 @@ Public Class JobsHotel4Tests
         End Using
     End Sub
 
+    ' The real estate recapitulation (btnRealIzvjestaji_Rekapitulacija, submenu "izvjestaji"): the screen lists the objects
+    ' saved through their list; the period "1/1/2009 to today" sets its dates; Print shows the report of the focused object.
+    <Fact>
+    Public Sub RealRekapitulacijaListsTheObjectsAndPrintsTheChosenObjectsPeriod()
+        Using f = JobsHotelTests.Glavna()
+            Dim o = Otvori(Of RealObjektiForm)(f, f.rpREAL, f.realObjekti)
+            For Each par In {({"1", "Poslovni centar"}), ({"2", "Stambena zgrada"})}
+                Klik(o.btnNovi)
+                o.txtID.Text = par(0)
+                o.txtNaziv.Text = par(1)
+                o.cboSkladiste.EditValue = 10
+                Klik(o.btnPrintaj)
+            Next
+            o.Close()
+            Dim u = Otvori(Of RealUpitnaForm)(f, f.rpREAL, f.btnRealIzvjestaji_Rekapitulacija)
+            Assert.Equal({"Poslovni centar", "Stambena zgrada"}, JobsHotelTests.Redovi(u.GView).Select(Function(r) CStr(r("OB_NAZIV"))).OrderBy(Function(x) x))
+            Assert.Equal({New Date(Today.Year, 1, 1), Today}, {CDate(u.deOdDatuma.EditValue), CDate(u.deDodatuma.EditValue)})
+            ' (The periods whose dates the code writes day first, "31/12/...", need a culture that reads the day first.)
+            u.cboPeriodi.SelectedIndex = 4
+            Assert.Equal({New Date(2009, 1, 1), Today}, {CDate(u.deOdDatuma.EditValue), CDate(u.deDodatuma.EditValue)})
+            u.GView.FocusedRowHandle = 1
+            Dim prije = Application.OpenForms.Count
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(u.btnPrint)))
+            Assert.Equal(prije + 1, Application.OpenForms.Count)
+            Application.OpenForms.Cast(Of Form)().Last().Close()
+            u.Close()
+        End Using
+    End Sub
+
 End Class
