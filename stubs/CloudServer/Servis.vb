@@ -131,6 +131,75 @@ Partial Public Class Store
                 Return Procitano(op, ulaz, pogled)
             End SyncLock
         End If
+        If op.Contract = "ICloudReal" AndAlso {"IndividualnaPotrosnja_Novi", "IndividualnaPotrosnja_PopulateGrid", "IndividualnaPotrosnja_PopulateGridBrojila", "IndividualnaPotrosnja_Snimi", "IndividualnaPotrosnja_Brisi"}.Contains(op.Name) Then
+            ' The individual consumption (IndividualnaPotrosnjaForm): the meters of a kind (0 power ... 5 cooling: the premises'
+            ' PP_BROJILOSTRUJA ... PP_BROJILOHLADJENJE) of the object's premises (family PP); a new period keeps a reading (family
+            ' IndividualnaPotrosnja) for each such meter with its premises and the number and tenant of the lease contract that
+            ' holds the premises (Ugovori_Poslovni, Ugovori); the list gives the object's readings of the kind (of one meter when
+            ' named); a save sets a reading's states, a delete removes it. The kinds without a meter (6-8) make no reading here.
+            SyncLock _lock
+                Dim prva = Function(porodica As String) As DataTable
+                               Dim k = Kept(firma, porodica, False)
+                               Return If(k Is Nothing OrElse k.Tables.Count = 0, New DataTable(porodica), k.Tables(0))
+                           End Function
+                Dim s = Function(v As Object) Convert.ToString(v)
+                Dim polje = Function(tb As DataTable, r As DataRow, c As String) If(r Is Nothing OrElse Not tb.Columns.Contains(c), Nothing, r(c))
+                Dim ds = Kept(firma, "IndividualnaPotrosnja", True)
+                If ds.Tables.Count = 0 Then ds.Tables.Add("tblIndividualnaPotrosnja")
+                Dim t = ds.Tables(0)
+                For Each c In {"IP_ID", "IP_MJESEC", "IP_GODINA", "IP_UREDJAJ", "IP_STANJE", "IP_STANJE2", "IP_STANJE3", "IP_STANJE4", "IP_STANJE5", "PP_BROJ", "UG_BROJUGOVORA", "IP_PARTNER", "BROJILO", "IP_OBJEKATID", "IP_TIP"}.Where(Function(x) Not t.Columns.Contains(x))
+                    t.Columns.Add(c)
+                Next
+                Dim tip = CInt(If(ulaz.ContainsKey("TipPotrosnje"), ulaz("TipPotrosnje"), If(ulaz.ContainsKey("TipTrosenja"), ulaz("TipTrosenja"), If(ulaz.ContainsKey("TipTroska"), ulaz("TipTroska"), -1))))
+                Dim kolona = If(tip >= 0 AndAlso tip <= 5, {"PP_BROJILOSTRUJA", "PP_BROJILOVODA", "PP_BROJILOPLIN", "PP_BROJILOVODATOPLA", "PP_BROJILOGRIJANJE", "PP_BROJILOHLADJENJE"}(Math.Max(tip, 0)), "")
+                Dim pp = prva("PP")
+                Dim brojila = pp.Rows.Cast(Of DataRow)().Where(Function(x) kolona <> "" AndAlso pp.Columns.Contains(kolona) AndAlso s(x("PP_OBJEKATID")) = s(ulaz("ObjekatID")) AndAlso s(x(kolona)) <> "").ToList()
+                Dim pogled As New DataSet("DS")
+                Select Case op.Name
+                    Case "IndividualnaPotrosnja_Novi"
+                        Dim veze = prva("Ugovori_Poslovni"), ugovori = prva("Ugovori")
+                        For Each p In brojila
+                            Dim veza = veze.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) s(polje(veze, x, "UPP_PP_ID")) = s(p("PP_ID")))
+                            Dim ugovor = ugovori.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) veza IsNot Nothing AndAlso s(polje(ugovori, x, "UG_ID")) = s(veza("UPP_UG_ID")))
+                            Dim r = t.NewRow()
+                            r("IP_ID") = NajveciId(ds) + 1 : r("IP_OBJEKATID") = ulaz("ObjekatID") : r("IP_TIP") = tip : r("IP_MJESEC") = ulaz("Mjesec") : r("IP_GODINA") = ulaz("Godina")
+                            r("PP_BROJ") = p("PP_BROJ") : r("BROJILO") = p(kolona) : r("UG_BROJUGOVORA") = If(polje(ugovori, ugovor, "UG_BROJUGOVORA"), DBNull.Value) : r("IP_PARTNER") = If(polje(ugovori, ugovor, "UG_ZAKUPACID"), DBNull.Value)
+                            For Each c In {"IP_STANJE", "IP_STANJE2", "IP_STANJE3", "IP_STANJE4", "IP_STANJE5"}
+                                r(c) = 0
+                            Next
+                            t.Rows.Add(r)
+                        Next
+                        Return New Dictionary(Of String, Object) From {{"", ""}}
+                    Case "IndividualnaPotrosnja_Snimi"
+                        For Each u As DataRow In CType(ulaz("DS"), DataSet).Tables(0).Rows
+                            Dim r = t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) s(x("IP_ID")) = s(u("IP_ID")))
+                            If r Is Nothing Then Continue For
+                            For Each c In {"IP_STANJE", "IP_STANJE2", "IP_STANJE3", "IP_STANJE4", "IP_STANJE5"}
+                                r(c) = u(c)
+                            Next
+                        Next
+                        Return New Dictionary(Of String, Object) From {{"", ""}}
+                    Case "IndividualnaPotrosnja_Brisi"
+                        For Each r In t.Rows.Cast(Of DataRow)().Where(Function(x) s(x("IP_ID")) = s(ulaz("ID"))).ToList()
+                            t.Rows.Remove(r)
+                        Next
+                        Return New Dictionary(Of String, Object) From {{"", ""}}
+                    Case "IndividualnaPotrosnja_PopulateGridBrojila"
+                        Dim b = pogled.Tables.Add("Brojila")
+                        b.Columns.Add("BROJILO")
+                        For Each x In brojila.Select(Function(p) s(p(kolona))).Distinct()
+                            b.Rows.Add(x)
+                        Next
+                    Case Else
+                        Dim k = t.Clone()
+                        For Each r In t.Rows.Cast(Of DataRow)().Where(Function(x) s(x("IP_OBJEKATID")) = s(ulaz("ObjekatID")) AndAlso s(x("IP_TIP")) = tip.ToString() AndAlso (s(ulaz("Brojilo")) = "" OrElse s(x("BROJILO")) = s(ulaz("Brojilo"))))
+                            k.ImportRow(r)
+                        Next
+                        pogled.Tables.Add(k)
+                End Select
+                Return Procitano(op, ulaz, pogled)
+            End SyncLock
+        End If
         If op.Contract <> "ICloudReal" OrElse Not {"Ugovori_PopulateGrid", "Eurostat_PopulateUgovori", "Eurostat_PopulateEurostat", "EuroStat_Snimi"}.Contains(op.Name) Then Return Nothing
         SyncLock _lock
             Dim ds = Kept(firma, "Eurostat", True)

@@ -14,9 +14,20 @@ Public Class JobsHotel4Tests
     Public Sub New()
         gMyDocFolder = Dokumenti.Value & "\"
         Prijavi()
-        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, JobsHotelTests.Skladista(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, Seed(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
         server.Start()
     End Sub
+
+    ''' <summary>JobsHotelTests' seed and one organisational unit (the business premises' unit).</summary>
+    Private Shared Function Seed() As String
+        Dim folder = Path.Combine(Path.GetTempPath(), "JobsHotel4Seed")
+        Directory.CreateDirectory(folder)
+        For Each d In Directory.GetFiles(JobsHotelTests.Skladista())
+            File.Copy(d, Path.Combine(folder, Path.GetFileName(d)), True)
+        Next
+        File.WriteAllText(Path.Combine(folder, "ObrJed.xml"), "<ObrJed><tblObrJed><OJ_ID>1</OJ_ID><OJ_NAZIV>Centrala</OJ_NAZIV><OJ_Aktivno>1</OJ_Aktivno></tblObrJed></ObrJed>")
+        Return folder
+    End Function
 
     Private Shared ReadOnly Dokumenti As New Lazy(Of String)(Function()
                                                                  Dim d = Path.Combine(Path.GetTempPath(), "JobsHotel4Docs")
@@ -100,6 +111,62 @@ Public Class JobsHotel4Tests
             Assert.Equal(prije + 1, Application.OpenForms.Count)
             Application.OpenForms.Cast(Of Form)().Last().Close()
             u.Close()
+        End Using
+    End Sub
+
+    ' The individual consumption of a kind (realIPStruja ... realIPHladjenje, one screen): premises 101 with a power and a
+    ' water meter, 201 with a power meter; a new period of power makes a reading for each power meter; one reading's states
+    ' saved, the other deleted (asked first: yes); the water's screen lists only the water meter.
+    <Fact>
+    Public Sub RealIndividualnaPotrosnjaMakesAReadingForEachMeterOfItsKindAndSavesAndDeletesThem()
+        Using f = JobsHotelTests.Glavna()
+            Dim o = Otvori(Of RealObjektiForm)(f, f.rpREAL, f.realObjekti)
+            Klik(o.btnNovi)
+            o.txtID.Text = "1"
+            o.txtNaziv.Text = "Poslovni centar"
+            o.cboSkladiste.EditValue = 10
+            Klik(o.btnPrintaj)
+            o.Close()
+            Dim p = Otvori(Of PoslovniProstoriForm)(f, f.rpREAL, f.realPoslovni)
+            For Each par In {({"101", "E-101", "V-101"}), ({"201", "E-201", ""})}
+                Klik(p.btnNovi)
+                p.txtBroj.Text = par(0)
+                p.txtNaziv.Text = "Ured " & par(0)
+                p.cePovrsina.EditValue = 40D
+                p.cboObrJed.EditValue = "1"
+                p.txtBrojiloStruja.Text = par(1)
+                p.txtBrojiloVoda.Text = par(2)
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(p.btnPrintaj)))
+            Next
+            p.Close()
+            Dim ip = Otvori(Of IndividualnaPotrosnjaForm)(f, f.rpREAL, f.realIPStruja)
+            Assert.Equal({"-SVA-", "E-101", "E-201"}, JobsHotelTests.Redovi(ip.GVBrojilo).Select(Function(r) CStr(r("BROJILO"))).OrderBy(Function(x) x, StringComparer.Ordinal))
+            Klik(ip.btnNovi)
+            ip.seMjesec.EditValue = 11
+            ip.seGodina.EditValue = Today.Year
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(ip.btnNewSave)))
+            ' The list follows the focused meter (the first); "-SVA-" (all meters) lists each.
+            Assert.Equal({"E-101"}, JobsHotelTests.Redovi(ip.GVStavke).Select(Function(r) CStr(r("BROJILO"))))
+            ip.GVBrojilo.FocusedRowHandle = 2
+            Dim redovi = JobsHotelTests.Redovi(ip.GVStavke)
+            Assert.Equal({"101:E-101", "201:E-201"}, redovi.Select(Function(r) CStr(r("PP_BROJ")) & ":" & CStr(r("BROJILO"))).OrderBy(Function(x) x))
+            ip.GVStavke.FocusedRowHandle = redovi.FindIndex(Function(r) CStr(r("BROJILO")) = "E-201")
+            Klik(ip.btnIzmjeni)
+            ip.ceStanje.EditValue = 1520.5D
+            ip.ceStanje2.EditValue = 300D
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(ip.btnPrintaj)))
+            ip.GVStavke.FocusedRowHandle = JobsHotelTests.Redovi(ip.GVStavke).FindIndex(Function(r) CStr(r("BROJILO")) = "E-101")
+            Assert.Equal(1, JobsHotelTests.Da(Sub() Klik(ip.btnBrisi)))
+            ip.Close()
+            ip = Otvori(Of IndividualnaPotrosnjaForm)(f, f.rpREAL, f.realIPStruja)
+            ip.GVBrojilo.FocusedRowHandle = 2
+            Dim r1 = JobsHotelTests.Redovi(ip.GVStavke).Single()
+            Assert.Equal({"E-201", "11", "1520.5", "300"}, {CStr(r1("BROJILO")), CStr(r1("IP_MJESEC")), CDec(r1("IP_STANJE")).ToString(Globalization.CultureInfo.InvariantCulture), CDec(r1("IP_STANJE2")).ToString("0.###", Globalization.CultureInfo.InvariantCulture)})
+            ip.Close()
+            ip = Otvori(Of IndividualnaPotrosnjaForm)(f, f.rpREAL, f.realIPVoda)
+            Assert.Equal({"-SVA-", "V-101"}, JobsHotelTests.Redovi(ip.GVBrojilo).Select(Function(r) CStr(r("BROJILO"))).OrderBy(Function(x) x, StringComparer.Ordinal))
+            Assert.Equal(0, ip.GVStavke.RowCount)
+            ip.Close()
         End Using
     End Sub
 
