@@ -116,7 +116,8 @@ Public Class JobsHotel4Tests
 
     ' The individual consumption of a kind (realIPStruja ... realIPHladjenje, one screen): premises 101 with a power and a
     ' water meter, 201 with a power meter; a new period of power makes a reading for each power meter; one reading's states
-    ' saved, the other deleted (asked first: yes); the water's screen lists only the water meter.
+    ' saved, the other deleted (asked first: yes); the water's screen lists only the water meter; a yearly charge needs its
+    ' service.
     <Fact>
     Public Sub RealIndividualnaPotrosnjaMakesAReadingForEachMeterOfItsKindAndSavesAndDeletesThem()
         Using f = JobsHotelTests.Glavna()
@@ -166,6 +167,12 @@ Public Class JobsHotel4Tests
             ip = Otvori(Of IndividualnaPotrosnjaForm)(f, f.rpREAL, f.realIPVoda)
             Assert.Equal({"-SVA-", "V-101"}, JobsHotelTests.Redovi(ip.GVBrojilo).Select(Function(r) CStr(r("BROJILO"))).OrderBy(Function(x) x, StringComparer.Ordinal))
             Assert.Equal(0, ip.GVStavke.RowCount)
+            ip.Close()
+            ' The yearly charges: a new year without its service is not made (the panel stays open).
+            ip = Otvori(Of IndividualnaPotrosnjaForm)(f, f.rpREAL, f.realIPGodisnji)
+            Klik(ip.btnNovi)
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(ip.btnNewSave)))
+            Assert.True(ip.GPNew.Visible)
             ip.Close()
         End Using
     End Sub
