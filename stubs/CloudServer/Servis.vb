@@ -12,6 +12,7 @@
 ' as sent (family Nalozi_Zag); their list (of a kind, VS) names customer, vehicle and servicer; a vehicle is found by id or
 ' plate with its latest owner, driver and last order; a new number counts the kind's orders of the year. An order's lines
 ' from a service norm (Nalozi_IzNormativa_*): a line per part of the norm (family Normativi) in the lines' family Nalozi_Sta.
+' The individual consumption's meters and readings (IndividualnaPotrosnja_*: from the object's premises' meters, family PP).
 Partial Public Class Store
 
     ''' <summary>The answer of an operation this file computes (see above), or Nothing for any other operation.</summary>

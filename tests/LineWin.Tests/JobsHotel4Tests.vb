@@ -2,8 +2,8 @@ Imports System.IO
 Imports System.Windows.Forms
 Imports LineWin
 
-' The hotel's, real estate's and service's jobs left by the other Jobs classes (the front desk's check-out of a company and
-' of a group; the real estate recapitulation; the service's control report): started as JobsHotelTests starts them (its
+' The hotel's and real estate's jobs left by the other Jobs classes (the front desk's check-out of a company and
+' of a group; the real estate recapitulation; the individual consumption's readings): started as JobsHotelTests starts them (its
 ' seed, main window, property, rooms and stays), the ribbon click of MainForm opens the screen, and the stand-in cloud
 ' server (stubs/CloudServer: Hotel.vb, Servis.vb) keeps and computes the answers.
 Public Class JobsHotel4Tests
