@@ -164,6 +164,7 @@ Partial Public Class Store
         ' More goods inquiries from the same documents: min/max, best sellers, value cards, sales by partner, inventories' stock, material used (Upiti.vb).
         Dim upiti = Me.Upiti(op, firma, ulaz)
         If upiti IsNot Nothing Then Return upiti
+        Dim izvjestaj = Izvjestaji(op, firma, ulaz) : If izvjestaj IsNot Nothing Then Return izvjestaj ' the old stock and the sales realization (Izvjestaji.vb)
         ' The periodic inventories' list, lines and save, worked out from the same documents (Inventure.vb).
         Dim inventure = Me.Inventure(op, firma, ulaz) : If inventure IsNot Nothing Then Return inventure
         ' The goods documents' deletes, a document made from an order and the rate import (Dokumenti.vb).

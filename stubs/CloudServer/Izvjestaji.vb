@@ -1,0 +1,99 @@
+' Stand-in cloud server: the old stock and the sales realization (CloudRMServisi3), worked out from the goods documents
+' kept in Roba.vb (family "Robno", tblRMZag / tblRMSta), as the bytes of a data set with the table UlaziIzlazi that
+' RMStareZaliheReport and RMRealizacijaReport read. The chosen warehouses (tblSklad), article groups (tblArtGrupe) and,
+' when sent, producers / importers (Proizvodjaci, Uvoznici: their till PLU) filter the lines; GroupPolja names the
+' grouping fields (dbo.table.FIELD|...), whose values are GRUPA1, GRUPA2 ... of each row, one row per group and article.
+' Report_StareZalihe: each article's stock up to the day (NaDan) whose last line (Vrsta 0 any document, 1 a line moving
+' stock in or out, 2 a line in) is BrojDana days or more before it: KOLICINA the stock, VRIJEDNOST its value in less out
+' at the price chosen (KontrolnoPolje 1 purchase, 2 selling, 3 retail), MaxiDatum that line's day, BrojDana the days since.
+' Report_RealizacijeRazno: the invoices' (kinds 2x) lines in the period: KOLICINA out, VRIJEDNOST at the price chosen,
+' nv the purchase value, MARZA, PDV and POPUST the lines' margin, tax and discount values, MARZAPOS the margin in % of nv.
+Partial Public Class Store
+
+    ''' <summary>The answer of one of these reports, or Nothing for any other operation.</summary>
+    Private Function Izvjestaji(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        If op.Contract <> "ICloudRMServisi3" OrElse Not {"Report_StareZalihe", "Report_RealizacijeRazno"}.Contains(op.Name) Then Return Nothing
+        Dim stare = op.Name = "Report_StareZalihe"
+        SyncLock _lock
+            Dim polje = Function(r As DataRow, k As String) If(r IsNot Nothing AndAlso r.Table.Columns.Contains(k), r(k), DBNull.Value)
+            Dim broj = Function(r As DataRow, k As String) If(IsDBNull(polje(r, k)) OrElse Convert.ToString(polje(r, k)) = "", 0D, Convert.ToDecimal(polje(r, k), Globalization.CultureInfo.InvariantCulture))
+            Dim artikli = Redovi(Kept(firma, "Artikli", False))
+            Dim partneri = Redovi(Kept(firma, "Partneri", False))
+            Dim artikal = Function(sifra As Object) artikli.FirstOrDefault(Function(a) Convert.ToString(a("ART_SIFRA")) = Convert.ToString(sifra))
+            Dim robno = Kept(firma, "Robno", False)
+            Dim zaglavlja = If(robno IsNot Nothing AndAlso robno.Tables.Contains("tblRMZag"), robno.Tables("tblRMZag").Rows.Cast(Of DataRow)().ToDictionary(Function(z) Convert.ToString(z("RMZ_ID"))), New Dictionary(Of String, DataRow))
+            Dim stavke = If(robno IsNot Nothing AndAlso robno.Tables.Contains("tblRMSta"), robno.Tables("tblRMSta").Rows.Cast(Of DataRow)().Where(Function(s) zaglavlja.ContainsKey(Convert.ToString(s("RMZ_ID")))).ToList(), New List(Of DataRow))
+            Dim zag = Function(s As DataRow) zaglavlja(Convert.ToString(s("RMZ_ID")))
+            Dim datum = Function(s As DataRow) If(IsDBNull(polje(zag(s), "RMZ_DATDOK")), Date.MinValue, CDate(zag(s)("RMZ_DATDOK")).Date)
+            Dim vrsta = Function(s As DataRow) If(IsDBNull(polje(zag(s), "RMZ_VD")), 0, CInt(zag(s)("RMZ_VD")) \ 10)
+            Dim izvor = CType(ulaz("DS"), DataSet)
+            Dim izbor = Function(tabela As String) If(izvor IsNot Nothing AndAlso izvor.Tables.Contains(tabela), izvor.Tables(tabela).Rows.Cast(Of DataRow)().Select(Function(x) Convert.ToString(x(0))).ToList(), Nothing)
+            Dim sklad = izbor("tblSklad"), grupeNiz = izbor("tblArtGrupe"), proizv = izbor("Proizvodjaci"), uvoz = izbor("Uvoznici")
+            ' A producer or importer chosen by its till PLU is the partner of that PLU.
+            Dim partnerPLU = Function(sifra As Object) Convert.ToString(polje(partneri.FirstOrDefault(Function(p) Convert.ToString(p("P_SIFRA")) = Convert.ToString(sifra)), "P_PLUKASE"))
+            Dim uzeta = Function(s As DataRow) As Boolean
+                            Dim a = artikal(s("RMS_SIFRA"))
+                            Return (sklad Is Nothing OrElse sklad.Contains(Convert.ToString(zag(s)("RMZ_SKLADISTE")))) AndAlso
+                                   (grupeNiz Is Nothing OrElse grupeNiz.Contains(Convert.ToString(polje(a, "ART_GRUPA")))) AndAlso
+                                   (proizv Is Nothing OrElse proizv.Contains(partnerPLU(polje(a, "ART_PROIZVID")))) AndAlso
+                                   (uvoz Is Nothing OrElse uvoz.Contains(partnerPLU(polje(a, "ART_UVOZNIK"))))
+                        End Function
+            Dim polja = Convert.ToString(ulaz("GroupPolja")).Split("|"c).Where(Function(x) x <> "").Select(Function(x) x.Substring(x.LastIndexOf("."c) + 1)).ToList()
+            Dim vrijednostPolja = Function(s As DataRow, k As String) As String
+                                      If k.StartsWith("RMZ_") Then Return Convert.ToString(polje(zag(s), k))
+                                      If k.StartsWith("P_") Then Return Convert.ToString(polje(partneri.FirstOrDefault(Function(p) Convert.ToString(p("P_SIFRA")) = Convert.ToString(polje(zag(s), "RMZ_PARTNER"))), k))
+                                      Return Convert.ToString(polje(artikal(s("RMS_SIFRA")), k))
+                                  End Function
+            Dim cijena = {"NV", "NV", "VPV", "MPV"}(Math.Max(0, Math.Min(CInt(ulaz("KontrolnoPolje")), 3)))
+            Dim t As New DataTable("UlaziIzlazi")
+            For i = 1 To Math.Max(polja.Count, 1)
+                t.Columns.Add("GRUPA" & i)
+            Next
+            t.Columns.Add("SIFRA") : t.Columns.Add("NAZIV")
+            For Each k In If(stare, {"KOLICINA", "VRIJEDNOST"}, {"KOLICINA", "VRIJEDNOST", "nv", "MARZA", "MARZAPOS", "PDV", "POPUST"})
+                t.Columns.Add(k, GetType(Decimal))
+            Next
+            Dim linije As IEnumerable(Of DataRow)
+            If stare Then
+                t.Columns.Add("MaxiDatum", GetType(Date)) : t.Columns.Add("BrojDana", GetType(Integer))
+                linije = stavke.Where(Function(s) datum(s) <= CDate(ulaz("NaDan")).Date AndAlso uzeta(s))
+            Else
+                linije = stavke.Where(Function(s) vrsta(s) = 2 AndAlso datum(s) >= CDate(ulaz("odDatuma")).Date AndAlso datum(s) <= CDate(ulaz("doDatuma")).Date AndAlso uzeta(s))
+            End If
+            For Each g In linije.GroupBy(Function(s) String.Join("|", polja.Select(Function(k) vrijednostPolja(s, k))) & "|" & Convert.ToString(s("RMS_SIFRA"))).OrderBy(Function(x) x.Key)
+                Dim r = t.NewRow()
+                For i = 0 To polja.Count - 1
+                    r("GRUPA" & (i + 1)) = vrijednostPolja(g.First(), polja(i))
+                Next
+                r("SIFRA") = g.First()("RMS_SIFRA") : r("NAZIV") = polje(artikal(g.First()("RMS_SIFRA")), "ART_NAZIV")
+                If stare Then
+                    ' Pro-formas (kinds 3x) move no stock.
+                    Dim zaliha = g.Where(Function(s) vrsta(s) <> 3).ToList()
+                    r("KOLICINA") = zaliha.Sum(Function(s) broj(s, "RMS_ULAZ") - broj(s, "RMS_IZLAZ"))
+                    r("VRIJEDNOST") = zaliha.Sum(Function(s) broj(s, "RMS_ULAZ" & cijena) - broj(s, "RMS_IZLAZ" & cijena))
+                    Dim vrstaDatuma = CInt(ulaz("Vrsta"))
+                    Dim zadnje = g.Where(Function(s) vrstaDatuma = 0 OrElse (vrstaDatuma = 1 AndAlso broj(s, "RMS_ULAZ") + broj(s, "RMS_IZLAZ") <> 0) OrElse (vrstaDatuma = 2 AndAlso broj(s, "RMS_ULAZ") <> 0)).Select(datum).DefaultIfEmpty(Date.MinValue).Max()
+                    If CDec(r("KOLICINA")) = 0 OrElse zadnje = Date.MinValue Then Continue For
+                    r("MaxiDatum") = zadnje
+                    r("BrojDana") = CInt((CDate(ulaz("NaDan")).Date - zadnje).TotalDays)
+                    If CInt(r("BrojDana")) < CInt(ulaz("BrojDana")) Then Continue For
+                Else
+                    r("KOLICINA") = g.Sum(Function(s) broj(s, "RMS_IZLAZ"))
+                    r("VRIJEDNOST") = g.Sum(Function(s) broj(s, "RMS_IZLAZ" & cijena))
+                    r("nv") = g.Sum(Function(s) broj(s, "RMS_IZLAZNV"))
+                    r("MARZA") = g.Sum(Function(s) broj(s, "RMS_IZLAZMARZAV"))
+                    r("MARZAPOS") = If(CDec(r("nv")) = 0, 0D, Math.Round(CDec(r("MARZA")) / CDec(r("nv")) * 100, 2))
+                    r("PDV") = g.Sum(Function(s) broj(s, "RMS_IZLAZPOREZV"))
+                    r("POPUST") = g.Sum(Function(s) broj(s, "RMS_POPUSTV"))
+                End If
+                t.Rows.Add(r)
+            Next
+            Dim izvjestaj As New DataSet("RMIzvjestaji1")
+            izvjestaj.Tables.Add(t)
+            Dim ms As New IO.MemoryStream()
+            izvjestaj.WriteXml(ms, XmlWriteMode.WriteSchema)
+            Return Odgovor(op, New Dictionary(Of String, Object) From {{"data", ms.ToArray()}, {"isZip", False}, {"sMessage", ""}})
+        End SyncLock
+    End Function
+
+End Class

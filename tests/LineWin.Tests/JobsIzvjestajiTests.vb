@@ -1,0 +1,107 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports LineWin
+
+' The reports of the VP, MP and PRO pages' "izvjestaji" menus (old stock, realization, ...) as the program runs them:
+' a receipt calculation and an invoice of goods are made through their screens (JobsUpitiTests.Dokumenti: warehouse 1,
+' A1 10 in and 4 out at 2.00, A2 20 in and 10 out at 1.00), the stand-in cloud server (stubs/CloudServer, in-process)
+' keeps them and works the report out of them (Izvjestaji.vb); the screen is opened from the ribbon (each page's item
+' lists its page's warehouses), once given a mistake its code checks, and its report's printed rows are read.
+Public Class JobsIzvjestajiTests
+    Implements IDisposable
+
+    Private ReadOnly server As CloudServer.Server
+
+    Public Sub New()
+        Prijavi()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, JobsUpitiTests.Podaci(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+        GL_ROBNO = 1
+        GL_PRO = 1
+        Try
+            JobsUpitiTests.Ucitaj()
+        Catch
+            Dispose()
+            Throw
+        End Try
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        server.Stop()
+        GL_ROBNO = 0
+        GL_PRO = 0
+    End Sub
+
+    Private Shared Function Skladista(ByVal g As DevExpress.XtraGrid.Views.Grid.GridView) As String
+        Return String.Join(",", Enumerable.Range(0, g.RowCount).Select(Function(i) Convert.ToString(g.GetRowCellValue(i, "SKL_ID"))))
+    End Function
+
+    Private Shared Function Kol(ByVal x As Decimal) As String
+        Return String.Format("{0:n" & gK & "}", x)
+    End Function
+
+    ' The old stock (btnVPStareZalihe; MP and PRO list their page's warehouses): with no warehouse ticked it warns; on a
+    ' day 100 days from now, stock older than 90 days: A1 6 (10 in, 4 out) worth 9.10 at selling prices (17.10 in, 8.00
+    ' out) and A2 10 worth 7.00, each 100 days since its last line.
+    <Fact>
+    Public Sub OldStockListsTheStockNotMovedForTheDays()
+        JobsUpitiTests.Dokumenti()
+        Using f As New MainForm
+            Dim h = f.Handle
+            For Each par In {Tuple.Create(CObj(f.rpVP), CObj(f.btnVPStareZalihe), "1,4"), Tuple.Create(CObj(f.rpMP), CObj(f.btnMPStareZalihe), "2"), Tuple.Create(CObj(f.rpPRO), CObj(f.btnPROStareZalihe), "3")}
+                Dim s = Otvori(Of RMStareZaliheUpitnaForm)(f, par.Item1, par.Item2)
+                JobsInventureTests.Ucitana(s)
+                Assert.Equal(par.Item3, Skladista(s.GView))
+                If par.Item3 = "1,4" Then
+                    Dim sklad = CType(GetType(RMStareZaliheUpitnaForm).GetField("selektSklad", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(s), GridCheckMarkSelection)
+                    sklad.ClearSelection()
+                    Assert.Equal(1, ZatvoriPoruke(Sub() Klik(s.btnPrintaj)))
+                    sklad.SelectRow(0, True)
+                    s.deOdDatuma.EditValue = Today.AddDays(100)
+                    s.ceBrojDana.EditValue = 90
+                    s.rgCijene.SelectedIndex = 1
+                    s.rgVrsta.SelectedIndex = 2
+                    Dim redovi = JobsUpitiTests.Ispisano(s.btnPrintaj)
+                    Dim a1 = redovi.Single(Function(r) r.Contains("A1")), a2 = redovi.Single(Function(r) r.Contains("A2"))
+                    Assert.Contains(Kol(6), a1) : Assert.Contains(FormatNumber(9.1, 2), a1) : Assert.Contains("100", a1)
+                    Assert.Contains(Kol(10), a2) : Assert.Contains(FormatNumber(7, 2), a2) : Assert.Contains("100", a2)
+                End If
+                ZatvoriPoruke(Sub() s.Close())
+                s.Dispose()
+            Next
+        End Using
+    End Sub
+
+    ' The realization (btnVPRealizacija; MP and PRO list their page's warehouses): with no article group chosen it warns;
+    ' for this month, at selling prices, the invoice's lines: A1 4 for 8.00 and A2 10 for 10.00.
+    <Fact>
+    Public Sub RealizationSumsTheInvoicesLinesPerArticle()
+        JobsUpitiTests.Dokumenti()
+        Using f As New MainForm
+            Dim h = f.Handle
+            For Each par In {Tuple.Create(CObj(f.rpVP), CObj(f.btnVPRealizacija), "1,4"), Tuple.Create(CObj(f.rpMP), CObj(f.btnMPRealizacija), "2"), Tuple.Create(CObj(f.rpPRO), CObj(f.btnPRORealizacija), "3")}
+                Dim r = Otvori(Of RMRealizacijaUpitna)(f, par.Item1, par.Item2)
+                JobsInventureTests.Ucitana(r)
+                Assert.Equal(par.Item3, Skladista(r.GView))
+                If par.Item3 = "1,4" Then
+                    r.gViewGrupe.ClearSelection()
+                    Assert.Equal(1, ZatvoriPoruke(Sub() Klik(r.btnPrintaj)))
+                    r.gViewGrupe.SelectAll()
+                    r.deOdDatuma.EditValue = New Date(Today.Year, Today.Month, 1)
+                    r.deDodatuma.EditValue = Today
+                    r.rgCijene.SelectedIndex = 1
+                    r.rgSintAnalitika.SelectedIndex = 1
+                    r.rgProizvUvoznik.SelectedIndex = 0
+                    r.rgObrJedPrimalac.SelectedIndex = 0
+                    Dim redovi = JobsUpitiTests.Ispisano(r.btnPrintaj)
+                    Dim a1 = redovi.Single(Function(x) x.Contains("A1")), a2 = redovi.Single(Function(x) x.Contains("A2"))
+                    Assert.Contains(Kol(4), a1) : Assert.Contains(FormatNumber(8, 2), a1)
+                    Assert.Contains(Kol(10), a2) : Assert.Contains(FormatNumber(10, 2), a2)
+                End If
+                ZatvoriPoruke(Sub() r.Close())
+                r.Dispose()
+            Next
+        End Using
+    End Sub
+
+End Class
