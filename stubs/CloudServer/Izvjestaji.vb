@@ -8,10 +8,13 @@
 ' at the price chosen (KontrolnoPolje 1 purchase, 2 selling, 3 retail), MaxiDatum that line's day, BrojDana the days since.
 ' Report_RealizacijeRazno: the invoices' (kinds 2x) lines in the period: KOLICINA out, VRIJEDNOST at the price chosen,
 ' nv the purchase value, MARZA, PDV and POPUST the lines' margin, tax and discount values, MARZAPOS the margin in % of nv.
+' The collective invoice's print (CloudRM PrintFakturaZbirna): the partner's invoices' (or pro-formas') lines in the period
+' (Faktura) and their tax per tariff (Porezi).
 Partial Public Class Store
 
     ''' <summary>The answer of one of these reports, or Nothing for any other operation.</summary>
     Private Function Izvjestaji(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        If op.Contract = "ICloudRM" AndAlso op.Name = "PrintFakturaZbirna" Then Return New Dictionary(Of String, Object) From {{"", Zbirna(firma, ulaz)}, {"sMessage", ""}}
         If op.Contract <> "ICloudRMServisi3" OrElse Not {"Report_StareZalihe", "Report_RealizacijeRazno"}.Contains(op.Name) Then Return Nothing
         Dim stare = op.Name = "Report_StareZalihe"
         SyncLock _lock
@@ -94,6 +97,39 @@ Partial Public Class Store
             izvjestaj.WriteXml(ms, XmlWriteMode.WriteSchema)
             Return Odgovor(op, New Dictionary(Of String, Object) From {{"data", ms.ToArray()}, {"isZip", False}, {"sMessage", ""}})
         End SyncLock
+    End Function
+
+    ''' <summary>The collective invoice's print data: the lines (as IspisFakture prints an invoice) of the partner's documents of
+    ''' the chosen warehouses in the period, Vrsta 1 the invoices (kinds 2x), 2 the pro-formas (3x); of the chosen groups
+    ''' (sNizGrupa, none: all). Vrsta 0 ("odgodjeno") names no rule in the program and gives no lines.</summary>
+    Private Function Zbirna(firma As String, ulaz As Dictionary(Of String, Object)) As DataSet
+        Dim odgovor As DataSet = IspisFakture(firma, 0)
+        Dim vrsta = CInt(ulaz("Vrsta"))
+        Dim sklad = Convert.ToString(ulaz("NizSkladista")).Split(","c).Select(Function(x) x.Trim()).ToList()
+        Dim grupe = Convert.ToString(ulaz("sNizGrupa")).Split(","c).Select(Function(x) x.Trim()).Where(Function(x) x <> "").ToList()
+        Dim odDana = CDate(ulaz("OdDat")).Date, doDana = CDate(ulaz("DoDat")).Date
+        SyncLock _lock
+            Dim artikli = Redovi(Kept(firma, "Artikli", False))
+            Dim robno = Kept(firma, "Robno", False)
+            If vrsta = 0 OrElse robno Is Nothing OrElse Not robno.Tables.Contains("tblRMZag") Then Return odgovor
+            For Each z In robno.Tables("tblRMZag").Rows.Cast(Of DataRow)().Where(Function(x) Not IsDBNull(x("RMZ_VD")) AndAlso CInt(x("RMZ_VD")) \ 10 = vrsta + 1 AndAlso
+                                                                              Convert.ToString(x("RMZ_PARTNER")) = Convert.ToString(ulaz("Partner")) AndAlso sklad.Contains(Convert.ToString(x("RMZ_SKLADISTE"))) AndAlso
+                                                                              Not IsDBNull(x("RMZ_DATDOK")) AndAlso CDate(x("RMZ_DATDOK")).Date >= odDana AndAlso CDate(x("RMZ_DATDOK")).Date <= doDana).OrderBy(Function(x) CDate(x("RMZ_DATDOK"))).ThenBy(Function(x) CInt(x("RMZ_ID")))
+                For Each r As DataRow In IspisFakture(firma, CInt(z("RMZ_ID"))).Tables("Faktura").Rows
+                    Dim a = artikli.FirstOrDefault(Function(x) Convert.ToString(x("ART_SIFRA")) = Convert.ToString(r("ARTIKAL_SIFRA")))
+                    If grupe.Count > 0 AndAlso (a Is Nothing OrElse Not grupe.Contains(Convert.ToString(a("ART_GRUPA")))) Then Continue For
+                    r("RBR") = odgovor.Tables("Faktura").Rows.Count + 1
+                    odgovor.Tables("Faktura").ImportRow(r)
+                Next
+            Next
+        End SyncLock
+        ' The tax recapitulation (Porezi): per tariff and rate, the lines' base and tax.
+        Dim porezi = odgovor.Tables.Add("Porezi")
+        porezi.Columns.Add("RMS_TARIFA") : porezi.Columns.Add("RMS_POREZPOS", GetType(Decimal)) : porezi.Columns.Add("Osnovica", GetType(Decimal)) : porezi.Columns.Add("Porez", GetType(Decimal))
+        For Each g In odgovor.Tables("Faktura").Rows.Cast(Of DataRow)().GroupBy(Function(x) Convert.ToString(x("RMS_TARIFA")) & "|" & Convert.ToString(x("RMS_POREZPOS"))).OrderBy(Function(x) x.Key)
+            porezi.Rows.Add(g.First()("RMS_TARIFA"), g.First()("RMS_POREZPOS"), g.Sum(Function(x) CDec(x("OSNOVICA"))), g.Sum(Function(x) CDec(x("POREZ_PRECIZNI"))))
+        Next
+        Return odgovor
     End Function
 
 End Class

@@ -104,4 +104,40 @@ Public Class JobsIzvjestajiTests
         End Using
     End Sub
 
+    ' The collective invoice (btnVPZbirneFakture; MP and PRO list their page's warehouses): without a buyer it warns; for K1,
+    ' this month, all invoices: the print has the invoice's lines, A1 4 and A2 10.
+    <Fact>
+    Public Sub CollectiveInvoicePrintsTheBuyersInvoicesLines()
+        JobsUpitiTests.Dokumenti()
+        Using f As New MainForm
+            Dim h = f.Handle
+            For Each par In {Tuple.Create(CObj(f.rpVP), CObj(f.btnVPZbirneFakture), "1,4"), Tuple.Create(CObj(f.rpMP), CObj(f.btnMPZbirneFakture), "2"), Tuple.Create(CObj(f.rpPRO), CObj(f.btnPROZbirneFakture), "3")}
+                Dim z = Otvori(Of RMZbirneFaktureUpitnaForm)(f, par.Item1, par.Item2)
+                ' Its Load builds its proposed period as day-first text, as the users' culture reads it.
+                Dim kultura = Threading.Thread.CurrentThread.CurrentCulture
+                Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("hr-HR")
+                Try
+                    JobsInventureTests.Ucitana(z)
+                Finally
+                    Threading.Thread.CurrentThread.CurrentCulture = kultura
+                End Try
+                Assert.Equal(par.Item3, Skladista(z.GView))
+                If par.Item3 = "1,4" Then
+                    z.txtDokument.Text = "Z-1"
+                    z.txtObrJed.Text = "1"
+                    Assert.Equal(1, ZatvoriPoruke(Sub() Klik(z.btnPrintaj)))
+                    z.txtKupac.Text = "K1"
+                    z.deOdDatuma.EditValue = New Date(Today.Year, Today.Month, 1)
+                    z.deDodatuma.EditValue = Today
+                    z.RBGVrsta.SelectedIndex = 1
+                    Dim redovi = JobsUpitiTests.Ispisano(z.btnPrintaj)
+                    Dim a1 = redovi.Single(Function(x) x.Contains("A1")), a2 = redovi.Single(Function(x) x.Contains("A2"))
+                    Assert.Contains(a1, Function(x) x.StartsWith("4")) : Assert.Contains(a2, Function(x) x.StartsWith("10"))
+                End If
+                ZatvoriPoruke(Sub() z.Close())
+                z.Dispose()
+            Next
+        End Using
+    End Sub
+
 End Class
