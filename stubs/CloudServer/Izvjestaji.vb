@@ -9,12 +9,14 @@
 ' Report_RealizacijeRazno: the invoices' (kinds 2x) lines in the period: KOLICINA out, VRIJEDNOST at the price chosen,
 ' nv the purchase value, MARZA, PDV and POPUST the lines' margin, tax and discount values, MARZAPOS the margin in % of nv.
 ' The collective invoice's print (CloudRM PrintFakturaZbirna): the partner's invoices' (or pro-formas') lines in the period
-' (Faktura) and their tax per tariff (Porezi).
+' (Faktura) and their tax per tariff (Porezi). The shifts' turnover (PrometSmjene_PoDatumuReport / _PoSmjeniReport, per receipt):
+' the till receipts of the warehouse in the period or shifts with their amount, payments, tax and categories.
 Partial Public Class Store
 
     ''' <summary>The answer of one of these reports, or Nothing for any other operation.</summary>
     Private Function Izvjestaji(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
         If op.Contract = "ICloudRM" AndAlso op.Name = "PrintFakturaZbirna" Then Return New Dictionary(Of String, Object) From {{"", Zbirna(firma, ulaz)}, {"sMessage", ""}}
+        If op.Contract = "ICloudRMServisi3" AndAlso {"PrometSmjene_PoDatumuReport", "PrometSmjene_PoSmjeniReport"}.Contains(op.Name) AndAlso CInt(ulaz("PoArtiklima")) = 0 Then Return New Dictionary(Of String, Object) From {{"", PrometSmjene(firma, ulaz)}}
         If op.Contract <> "ICloudRMServisi3" OrElse Not {"Report_StareZalihe", "Report_RealizacijeRazno"}.Contains(op.Name) Then Return Nothing
         Dim stare = op.Name = "Report_StareZalihe"
         SyncLock _lock
@@ -97,6 +99,55 @@ Partial Public Class Store
             izvjestaj.WriteXml(ms, XmlWriteMode.WriteSchema)
             Return Odgovor(op, New Dictionary(Of String, Object) From {{"data", ms.ToArray()}, {"isZip", False}, {"sMessage", ""}})
         End SyncLock
+    End Function
+
+    ''' <summary>The shifts' turnover: the till receipts (headers with a till, RMZ_POS_KASA) of the warehouse in the period, or
+    ''' in the shifts OdSmjene..DoSmjene, of the till SamoSaKase (0 or 255: every till): PrometSmjeneDT a row per receipt with
+    ''' its amount (its lines' retail value), NP its payments per method, Porezi the lines' base and tax per tariff, KAT the
+    ''' lines' retail value per category of their articles' groups.</summary>
+    Private Function PrometSmjene(firma As String, ulaz As Dictionary(Of String, Object)) As DataSet
+        Dim odgovor As New DataSet("RMIzvjestaji1")
+        Dim t = odgovor.Tables.Add("PrometSmjeneDT")
+        t.Columns.Add("RMZ_DOK") : t.Columns.Add("RMZ_POS_KASA", GetType(Integer)) : t.Columns.Add("RMZ_POS_SMJENA", GetType(Integer)) : t.Columns.Add("VRIJEME", GetType(Date)) : t.Columns.Add("BF") : t.Columns.Add("Iznos", GetType(Decimal))
+        Dim np = odgovor.Tables.Add("NP") : np.Columns.Add("NP_NAZIV") : np.Columns.Add("Uplata", GetType(Decimal))
+        Dim porezi = odgovor.Tables.Add("Porezi")
+        porezi.Columns.Add("RMS_TARIFA") : porezi.Columns.Add("RMS_POREZPOS", GetType(Decimal)) : porezi.Columns.Add("Osnovica", GetType(Decimal)) : porezi.Columns.Add("Porez", GetType(Decimal))
+        Dim kat = odgovor.Tables.Add("KAT") : kat.Columns.Add("KAT") : kat.Columns.Add("IZNOS", GetType(Decimal))
+        Dim broj = Function(r As DataRow, k As String) If(Not r.Table.Columns.Contains(k) OrElse IsDBNull(r(k)) OrElse Convert.ToString(r(k)) = "", 0D, Convert.ToDecimal(r(k), Globalization.CultureInfo.InvariantCulture))
+        SyncLock _lock
+            Dim robno = Kept(firma, "Robno", False)
+            If robno Is Nothing OrElse Not robno.Tables.Contains("tblRMZag") OrElse Not robno.Tables("tblRMZag").Columns.Contains("RMZ_POS_KASA") Then Return odgovor
+            Dim kasa = CInt(ulaz("SamoSaKase"))
+            Dim uzet = Function(z As DataRow) As Boolean
+                           If Convert.ToString(z("RMZ_SKLADISTE")) <> Convert.ToString(ulaz("Skladiste")) OrElse broj(z, "RMZ_POS_KASA") = 0 Then Return False
+                           If kasa <> 0 AndAlso kasa <> 255 AndAlso broj(z, "RMZ_POS_KASA") <> kasa Then Return False
+                           If ulaz.ContainsKey("OdSmjene") Then Return broj(z, "RMZ_POS_SMJENA") >= CInt(ulaz("OdSmjene")) AndAlso broj(z, "RMZ_POS_SMJENA") <= CInt(ulaz("DoSmjene"))
+                           Return Not IsDBNull(z("RMZ_DATDOK")) AndAlso CDate(z("RMZ_DATDOK")).Date >= CDate(ulaz("OdDatuma")).Date AndAlso CDate(z("RMZ_DATDOK")).Date <= CDate(ulaz("DoDatuma")).Date
+                       End Function
+            Dim racuni = robno.Tables("tblRMZag").Rows.Cast(Of DataRow)().Where(uzet).OrderBy(Function(z) CInt(z("RMZ_ID"))).ToList()
+            Dim idevi = racuni.Select(Function(z) Convert.ToString(z("RMZ_ID"))).ToList()
+            Dim stavke = If(robno.Tables.Contains("tblRMSta"), robno.Tables("tblRMSta").Rows.Cast(Of DataRow)().Where(Function(s) idevi.Contains(Convert.ToString(s("RMZ_ID")))).ToList(), New List(Of DataRow))
+            For Each z In racuni
+                t.Rows.Add(z("RMZ_DOK"), CInt(broj(z, "RMZ_POS_KASA")), CInt(broj(z, "RMZ_POS_SMJENA")), z("RMZ_DATDOK"), If(z.Table.Columns.Contains("RMZ_BF"), z("RMZ_BF"), DBNull.Value),
+                           stavke.Where(Function(s) Convert.ToString(s("RMZ_ID")) = Convert.ToString(z("RMZ_ID"))).Sum(Function(s) broj(s, "RMS_IZLAZMPV")))
+            Next
+            For Each g In Redovi(Kept(firma, "FaktSta", False)).Where(Function(p) p.Table.Columns.Contains("NP_NAZIV") AndAlso idevi.Contains(Convert.ToString(p("RMZ_ID")))).GroupBy(Function(p) Convert.ToString(p("NP_NAZIV"))).OrderBy(Function(x) x.Key)
+                np.Rows.Add(g.Key, g.Sum(Function(p) broj(p, "RMZ_UPLATA")))
+            Next
+            For Each g In stavke.GroupBy(Function(s) Convert.ToString(s("RMS_TARIFA")) & "|" & broj(s, "RMS_POREZPOS")).OrderBy(Function(x) x.Key)
+                porezi.Rows.Add(g.First()("RMS_TARIFA"), broj(g.First(), "RMS_POREZPOS"), g.Sum(Function(s) broj(s, "RMS_IZLAZVPV")), g.Sum(Function(s) broj(s, "RMS_IZLAZPOREZV")))
+            Next
+            Dim artikli = Redovi(Kept(firma, "Artikli", False)), grupe = Redovi(Kept(firma, "GrupeArtikala", False))
+            Dim kategorija = Function(s As DataRow) As String
+                                 Dim a = artikli.FirstOrDefault(Function(x) Convert.ToString(x("ART_SIFRA")) = Convert.ToString(s("RMS_SIFRA")))
+                                 Dim gr = If(a Is Nothing, Nothing, grupe.FirstOrDefault(Function(x) Convert.ToString(x("AGP_ID")) = Convert.ToString(a("ART_GRUPA"))))
+                                 Return If(gr Is Nothing OrElse Not gr.Table.Columns.Contains("AGP_KATEGORIJA"), "", Convert.ToString(gr("AGP_KATEGORIJA")))
+                             End Function
+            For Each g In stavke.GroupBy(kategorija).OrderBy(Function(x) x.Key)
+                kat.Rows.Add(g.Key, g.Sum(Function(s) broj(s, "RMS_IZLAZMPV")))
+            Next
+        End SyncLock
+        Return odgovor
     End Function
 
     ''' <summary>The collective invoice's print data: the lines (as IspisFakture prints an invoice) of the partner's documents of

@@ -1,6 +1,7 @@
 Imports System.IO
 Imports System.Windows.Forms
 Imports LineWin
+Imports Microsoft.Win32
 
 ' The reports of the VP, MP and PRO pages' "izvjestaji" menus (old stock, realization, ...) as the program runs them:
 ' a receipt calculation and an invoice of goods are made through their screens (JobsUpitiTests.Dokumenti: warehouse 1,
@@ -10,7 +11,7 @@ Imports LineWin
 Public Class JobsIzvjestajiTests
     Implements IDisposable
 
-    Private ReadOnly server As CloudServer.Server
+    Private server As CloudServer.Server
 
     Public Sub New()
         Prijavi()
@@ -138,6 +139,59 @@ Public Class JobsIzvjestajiTests
                 z.Dispose()
             Next
         End Using
+    End Sub
+
+    ' The shifts' turnover (btnMPPrometSmjene) over a till receipt made through the till (store 2, till 1; the server now
+    ' starts from JobsPOSTests' till seeds): A1 and two A2 sold for 4.00 in cash. By date, this month, the receipt of till 1
+    ' is listed with its 4.00. (Its one check, no store chosen, cannot happen: the single-select list keeps its focused row.)
+    <Fact>
+    Public Sub ShiftTurnoverListsTheTillsReceipts()
+        server.Stop()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, JobsPOSTests.Podaci(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+        Const kljuc As String = "Software\lorneTra\LineWin"
+        Dim staraVrsta = FiskVrstaG, stariOut = FiskOutG, stariIn = FiskInG
+        Dim racun = Path.Combine(Path.GetTempPath(), "JobsIzvjestaji_" & Guid.NewGuid().ToString("N") & ".txt")
+        Using rk = Registry.CurrentUser.CreateSubKey(kljuc)
+            rk.SetValue("ELPOSProdavnica", "2")
+            rk.SetValue("ELPOSKasa", "1")
+        End Using
+        Try
+            ZatvoriPoruke(Sub()
+                              JobsPOSTests.Ucitaj()
+                              classArtikliKategorije.QueueGrupeArtikala(1)
+                              InicijalizacijaPosKase()
+                          End Sub)
+            FiskVrstaG = FiskalniPrinter.DOS : FiskOutG = racun : FiskInG = "5##40##"
+            Using f As New MainForm
+                Dim kasa = Otvori(Of POSForm)(f, f.rpMP, f.btnMPPOS)
+                ZatvoriPoruke(Sub() JobsPOSTests.Ucitana(kasa))
+                GetType(Control).GetMethod("OnGotFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(kasa.txtSifra, New Object() {EventArgs.Empty})
+                JobsPOSTests.Unesi(kasa.txtSifra, "A1")
+                kasa.ceKolicina.EditValue = 2D
+                JobsPOSTests.Unesi(kasa.txtSifra, "A2")
+                Assert.Equal(FormatNumber(4D, 2), kasa.lblZbir.Text)
+                Assert.Equal(0, ZatvoriPoruke(Sub() kasa.btnPrint.GetType().GetMethod("PerformClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(kasa.btnPrint, New Object() {Nothing})))
+                kasa.Close()
+
+                Dim p = Otvori(Of PrometSmjeneUpitna)(f, f.rpMP, f.btnMPPrometSmjene)
+                JobsInventureTests.Ucitana(p)
+                Assert.Equal("2", Skladista(p.GView))
+                p.cePoDatumu.Checked = True
+                p.deOdDatuma.EditValue = New Date(Today.Year, Today.Month, 1)
+                p.deDodatuma.EditValue = Today
+                Dim redovi = JobsUpitiTests.Ispisano(p.btnPrintaj)
+                ' The till's group (till 1, 4.00) and its receipt (number, time, 4.00).
+                Assert.Contains(redovi, Function(x) x.Length = 3 AndAlso x(1) = "1" AndAlso x(2) = FormatNumber(4D, 2))
+                Assert.Contains(redovi, Function(x) x.Length = 4 AndAlso x(0) = "000001" AndAlso x(3) = FormatNumber(4D, 2))
+                ZatvoriPoruke(Sub() p.Close())
+            End Using
+        Finally
+            FiskVrstaG = staraVrsta : FiskOutG = stariOut : FiskInG = stariIn
+            Registry.CurrentUser.OpenSubKey(kljuc, True)?.DeleteValue("ELPOSProdavnica", False)
+            Registry.CurrentUser.OpenSubKey(kljuc, True)?.DeleteValue("ELPOSKasa", False)
+            If File.Exists(racun) Then File.Delete(racun)
+        End Try
     End Sub
 
 End Class
