@@ -10,12 +10,18 @@
 ' nv the purchase value, MARZA, PDV and POPUST the lines' margin, tax and discount values, MARZAPOS the margin in % of nv.
 ' The collective invoice's print (CloudRM PrintFakturaZbirna): the partner's invoices' (or pro-formas') lines in the period
 ' (Faktura) and their tax per tariff (Porezi). The shifts' turnover (PrometSmjene_PoDatumuReport / _PoSmjeniReport, per receipt):
-' the till receipts of the warehouse in the period or shifts with their amount, payments, tax and categories.
+' the till receipts of the warehouse in the period or shifts with their amount, payments, tax and categories. The payments'
+' pivot (CloudRMServisi2 FaktureNaciniPlacanja_Pivotkontrola): each kept payment of the warehouse's documents with its document.
 Partial Public Class Store
 
     ''' <summary>The answer of one of these reports, or Nothing for any other operation.</summary>
     Private Function Izvjestaji(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
         If op.Contract = "ICloudRM" AndAlso op.Name = "PrintFakturaZbirna" Then Return New Dictionary(Of String, Object) From {{"", Zbirna(firma, ulaz)}, {"sMessage", ""}}
+        If op.Name = "FaktureNaciniPlacanja_Pivotkontrola" Then
+            Dim ms As New IO.MemoryStream()
+            PlacanjaPivot(firma, ulaz).WriteXml(ms, XmlWriteMode.WriteSchema)
+            Return Odgovor(op, New Dictionary(Of String, Object) From {{"Bajtovi", ms.ToArray()}, {"IsZip", False}, {"Odgovor", ""}})
+        End If
         If op.Contract = "ICloudRMServisi3" AndAlso {"PrometSmjene_PoDatumuReport", "PrometSmjene_PoSmjeniReport"}.Contains(op.Name) AndAlso CInt(ulaz("PoArtiklima")) = 0 Then Return New Dictionary(Of String, Object) From {{"", PrometSmjene(firma, ulaz)}}
         If op.Contract <> "ICloudRMServisi3" OrElse Not {"Report_StareZalihe", "Report_RealizacijeRazno"}.Contains(op.Name) Then Return Nothing
         Dim stare = op.Name = "Report_StareZalihe"
@@ -145,6 +151,41 @@ Partial Public Class Store
                              End Function
             For Each g In stavke.GroupBy(kategorija).OrderBy(Function(x) x.Key)
                 kat.Rows.Add(g.Key, g.Sum(Function(s) broj(s, "RMS_IZLAZMPV")))
+            Next
+        End SyncLock
+        Return odgovor
+    End Function
+
+    ''' <summary>The payments' pivot: a row per payment kept with a document (family FaktSta, by RMZ_ID) of the warehouse in the
+    ''' period, or (PoSmjeni) in the shifts OdSmjene..DoSmjene: the document's warehouse (and name), shift, till, number, day,
+    ''' partner, recipient and the partner's type, its amount (MPV, its lines' retail value), the method (NP_NAZIV) and the
+    ''' payment (RMZ_UPLATA). UserName and OdgodjenoPlacanje stay empty: nothing names what fills them.</summary>
+    Private Function PlacanjaPivot(firma As String, ulaz As Dictionary(Of String, Object)) As DataSet
+        Dim odgovor As New DataSet("Grid")
+        Dim t = odgovor.Tables.Add("Placanja")
+        For Each k In {"RMZ_SKLADISTE", "SKL_NAZIV", "RMZ_POS_SMJENA", "RMZ_POS_KASA", "RMZ_DOK", "RMZ_DATDOK", "RMZ_PARTNER", "RMZ_PRIMALAC", "P_TIP", "NP_NAZIV", "MPV", "RMZ_UPLATA", "UserName", "OdgodjenoPlacanje"}
+            t.Columns.Add(k, If(k = "RMZ_DATDOK", GetType(Date), If(k = "MPV" OrElse k = "RMZ_UPLATA", GetType(Decimal), If(k.StartsWith("RMZ_POS") OrElse k = "RMZ_SKLADISTE", GetType(Integer), GetType(String)))))
+        Next
+        Dim broj = Function(r As DataRow, k As String) If(r Is Nothing OrElse Not r.Table.Columns.Contains(k) OrElse IsDBNull(r(k)) OrElse Convert.ToString(r(k)) = "", 0D, Convert.ToDecimal(r(k), Globalization.CultureInfo.InvariantCulture))
+        Dim tekst = Function(r As DataRow, k As String) If(r Is Nothing OrElse Not r.Table.Columns.Contains(k), "", Convert.ToString(r(k)))
+        SyncLock _lock
+            Dim robno = Kept(firma, "Robno", False)
+            If robno Is Nothing OrElse Not robno.Tables.Contains("tblRMZag") Then Return odgovor
+            Dim zaglavlja = robno.Tables("tblRMZag").Rows.Cast(Of DataRow)().ToDictionary(Function(z) Convert.ToString(z("RMZ_ID")))
+            Dim stavke = If(robno.Tables.Contains("tblRMSta"), robno.Tables("tblRMSta").Rows.Cast(Of DataRow)().ToList(), New List(Of DataRow))
+            Dim skladista = Redovi(Kept(firma, "Sklad", False)), partneri = Redovi(Kept(firma, "Partneri", False))
+            For Each p In Redovi(Kept(firma, "FaktSta", False)).Where(Function(x) x.Table.Columns.Contains("NP_NAZIV") AndAlso x.Table.Columns.Contains("RMZ_ID")).OrderBy(Function(x) CInt(x("RMZ_ID")))
+                Dim z As DataRow = Nothing
+                If Not zaglavlja.TryGetValue(Convert.ToString(p("RMZ_ID")), z) OrElse Convert.ToString(z("RMZ_SKLADISTE")) <> Convert.ToString(ulaz("Skladiste")) Then Continue For
+                If CBool(ulaz("PoSmjeni")) Then
+                    If broj(z, "RMZ_POS_SMJENA") < CInt(ulaz("OdSmjene")) OrElse broj(z, "RMZ_POS_SMJENA") > CInt(ulaz("DoSmjene")) Then Continue For
+                ElseIf IsDBNull(z("RMZ_DATDOK")) OrElse CDate(z("RMZ_DATDOK")).Date < CDate(ulaz("OdDatuma")).Date OrElse CDate(z("RMZ_DATDOK")).Date > CDate(ulaz("DoDatuma")).Date Then
+                    Continue For
+                End If
+                Dim partner = partneri.FirstOrDefault(Function(x) Convert.ToString(x("P_SIFRA")) = tekst(z, "RMZ_PARTNER"))
+                t.Rows.Add(CInt(broj(z, "RMZ_SKLADISTE")), tekst(skladista.FirstOrDefault(Function(x) Convert.ToString(x("SKL_ID")) = Convert.ToString(z("RMZ_SKLADISTE"))), "SKL_NAZIV"),
+                           CInt(broj(z, "RMZ_POS_SMJENA")), CInt(broj(z, "RMZ_POS_KASA")), tekst(z, "RMZ_DOK"), z("RMZ_DATDOK"), tekst(z, "RMZ_PARTNER"), tekst(z, "RMZ_PRIMALAC"), tekst(partner, "P_TIP"),
+                           tekst(p, "NP_NAZIV"), stavke.Where(Function(s) Convert.ToString(s("RMZ_ID")) = Convert.ToString(z("RMZ_ID"))).Sum(Function(s) broj(s, "RMS_IZLAZMPV")), broj(p, "RMZ_UPLATA"), "", "")
             Next
         End SyncLock
         Return odgovor

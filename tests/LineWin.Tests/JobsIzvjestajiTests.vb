@@ -141,11 +141,9 @@ Public Class JobsIzvjestajiTests
         End Using
     End Sub
 
-    ' The shifts' turnover (btnMPPrometSmjene) over a till receipt made through the till (store 2, till 1; the server now
-    ' starts from JobsPOSTests' till seeds): A1 and two A2 sold for 4.00 in cash. By date, this month, the receipt of till 1
-    ' is listed with its 4.00. (Its one check, no store chosen, cannot happen: the single-select list keeps its focused row.)
-    <Fact>
-    Public Sub ShiftTurnoverListsTheTillsReceipts()
+    ' A till receipt made through the till (store 2, till 1; the server now starts from JobsPOSTests' till seeds): A1 and
+    ' two A2 sold for 4.00 in cash; then the inquiry runs in the same main window.
+    Private Sub NaKasi(ByVal upit As Action(Of MainForm))
         server.Stop()
         server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, JobsPOSTests.Podaci(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
         server.Start()
@@ -165,6 +163,7 @@ Public Class JobsIzvjestajiTests
             FiskVrstaG = FiskalniPrinter.DOS : FiskOutG = racun : FiskInG = "5##40##"
             Using f As New MainForm
                 Dim kasa = Otvori(Of POSForm)(f, f.rpMP, f.btnMPPOS)
+                Dim hk = kasa.Handle
                 ZatvoriPoruke(Sub() JobsPOSTests.Ucitana(kasa))
                 GetType(Control).GetMethod("OnGotFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(kasa.txtSifra, New Object() {EventArgs.Empty})
                 JobsPOSTests.Unesi(kasa.txtSifra, "A1")
@@ -173,18 +172,7 @@ Public Class JobsIzvjestajiTests
                 Assert.Equal(FormatNumber(4D, 2), kasa.lblZbir.Text)
                 Assert.Equal(0, ZatvoriPoruke(Sub() kasa.btnPrint.GetType().GetMethod("PerformClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(kasa.btnPrint, New Object() {Nothing})))
                 kasa.Close()
-
-                Dim p = Otvori(Of PrometSmjeneUpitna)(f, f.rpMP, f.btnMPPrometSmjene)
-                JobsInventureTests.Ucitana(p)
-                Assert.Equal("2", Skladista(p.GView))
-                p.cePoDatumu.Checked = True
-                p.deOdDatuma.EditValue = New Date(Today.Year, Today.Month, 1)
-                p.deDodatuma.EditValue = Today
-                Dim redovi = JobsUpitiTests.Ispisano(p.btnPrintaj)
-                ' The till's group (till 1, 4.00) and its receipt (number, time, 4.00).
-                Assert.Contains(redovi, Function(x) x.Length = 3 AndAlso x(1) = "1" AndAlso x(2) = FormatNumber(4D, 2))
-                Assert.Contains(redovi, Function(x) x.Length = 4 AndAlso x(0) = "000001" AndAlso x(3) = FormatNumber(4D, 2))
-                ZatvoriPoruke(Sub() p.Close())
+                upit(f)
             End Using
         Finally
             FiskVrstaG = staraVrsta : FiskOutG = stariOut : FiskInG = stariIn
@@ -192,6 +180,50 @@ Public Class JobsIzvjestajiTests
             Registry.CurrentUser.OpenSubKey(kljuc, True)?.DeleteValue("ELPOSKasa", False)
             If File.Exists(racun) Then File.Delete(racun)
         End Try
+    End Sub
+
+    ' The shifts' turnover (btnMPPrometSmjene) over the till receipt (NaKasi): by date, this month, the receipt of till 1 is
+    ' listed with its 4.00. (Its one check, no store chosen, cannot happen: the single-select list keeps its focused row.)
+    <Fact>
+    Public Sub ShiftTurnoverListsTheTillsReceipts()
+        NaKasi(Sub(f)
+                   Dim p = Otvori(Of PrometSmjeneUpitna)(f, f.rpMP, f.btnMPPrometSmjene)
+                   JobsInventureTests.Ucitana(p)
+                   Assert.Equal("2", Skladista(p.GView))
+                   p.cePoDatumu.Checked = True
+                   p.deOdDatuma.EditValue = New Date(Today.Year, Today.Month, 1)
+                   p.deDodatuma.EditValue = Today
+                   Dim redovi = JobsUpitiTests.Ispisano(p.btnPrintaj)
+                   ' The till's group (till 1, 4.00) and its receipt (number, time, 4.00).
+                   Assert.Contains(redovi, Function(x) x.Length = 3 AndAlso x(1) = "1" AndAlso x(2) = FormatNumber(4D, 2))
+                   Assert.Contains(redovi, Function(x) x.Length = 4 AndAlso x(0) = "000001" AndAlso x(3) = FormatNumber(4D, 2))
+                   ZatvoriPoruke(Sub() p.Close())
+               End Sub)
+    End Sub
+
+    ' The payments' pivot (btnMPPivotNacinPlacanja; VP and PRO list their page's warehouses) over the till receipt (NaKasi):
+    ' with no store chosen it warns; for store 2 today, the receipt's cash payment: till 1, Gotovina 4.00 of its 4.00. The VP
+    ' and PRO items list no store (the till's seeds have only retail store 2).
+    <Fact>
+    Public Sub PaymentsPivotShowsTheReceiptsPayment()
+        NaKasi(Sub(f)
+                   Dim p = Otvori(Of RMUpitnaPivotSmjene)(f, f.rpMP, f.btnMPPivotNacinPlacanja)
+                   JobsInventureTests.Ucitana(p)
+                   Assert.Equal(1, ZatvoriPoruke(Sub() Klik(p.btnOsvjezi)))
+                   p.LookUpSkladista.EditValue = 2S
+                   p.deOdDatuma.EditValue = Today
+                   p.deDodatuma.EditValue = Today
+                   Assert.Equal(0, ZatvoriPoruke(Sub() Klik(p.btnOsvjezi)))
+                   Dim t = CType(p.PG.DataSource, DataTable)
+                   Assert.Equal({"1|Gotovina|4.00|4.00"}, t.Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r("RMZ_POS_KASA"), r("NP_NAZIV"), CDec(r("RMZ_UPLATA")).ToString("0.00"), CDec(r("MPV")).ToString("0.00"))).ToArray())
+                   ZatvoriPoruke(Sub() p.Close())
+                   For Each par In {Tuple.Create(CObj(f.rpVP), CObj(f.btnVPPivotNacinPlacanja)), Tuple.Create(CObj(f.rpPRO), CObj(f.btnPROPivotNacinPlacanja))}
+                       Dim q = Otvori(Of RMUpitnaPivotSmjene)(f, par.Item1, par.Item2)
+                       JobsInventureTests.Ucitana(q)
+                       Assert.Empty(CType(q.LookUpSkladista.Properties.DataSource, DataTable).Rows)
+                       ZatvoriPoruke(Sub() q.Close())
+                   Next
+               End Sub)
     End Sub
 
 End Class
