@@ -11,12 +11,14 @@
 ' The collective invoice's print (CloudRM PrintFakturaZbirna): the partner's invoices' (or pro-formas') lines in the period
 ' (Faktura) and their tax per tariff (Porezi). The shifts' turnover (PrometSmjene_PoDatumuReport / _PoSmjeniReport, per receipt):
 ' the till receipts of the warehouse in the period or shifts with their amount, payments, tax and categories. The payments'
-' pivot (CloudRMServisi2 FaktureNaciniPlacanja_Pivotkontrola): each kept payment of the warehouse's documents with its document.
+' pivot (CloudRMServisi2 FaktureNaciniPlacanja_Pivotkontrola): each kept payment of the warehouse's documents with its document;
+' the turnover by payment method (CloudRMServisi Fakture_PrometPoNacinuPlacanja): those payments summed per method and group.
 Partial Public Class Store
 
     ''' <summary>The answer of one of these reports, or Nothing for any other operation.</summary>
     Private Function Izvjestaji(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
         If op.Contract = "ICloudRM" AndAlso op.Name = "PrintFakturaZbirna" Then Return New Dictionary(Of String, Object) From {{"", Zbirna(firma, ulaz)}, {"sMessage", ""}}
+        If op.Contract = "ICloudRMServisi" AndAlso op.Name = "Fakture_PrometPoNacinuPlacanja" Then Return New Dictionary(Of String, Object) From {{"", PrometPoNacinuPlacanja(firma, ulaz)}}
         If op.Name = "FaktureNaciniPlacanja_Pivotkontrola" Then
             Dim ms As New IO.MemoryStream()
             PlacanjaPivot(firma, ulaz).WriteXml(ms, XmlWriteMode.WriteSchema)
@@ -151,6 +153,36 @@ Partial Public Class Store
                              End Function
             For Each g In stavke.GroupBy(kategorija).OrderBy(Function(x) x.Key)
                 kat.Rows.Add(g.Key, g.Sum(Function(s) broj(s, "RMS_IZLAZMPV")))
+            Next
+        End SyncLock
+        Return odgovor
+    End Function
+
+    ''' <summary>The turnover by payment method (PrometFakturaDT): the payments kept with the documents (FaktSta, by RMZ_ID) of the
+    ''' chosen warehouses in the period, summed (MPV) per method (PARTNER, as the report's recapitulation names it) within the
+    ''' two groups the report lays out: Grupa 0 by warehouse (DOK the warehouse, NALOG the day), else by day (DOK the day, NALOG
+    ''' the warehouse); with Nula_BezDnevne 2 or 3 also per user (KORISNIK: the header's RMZ_USERID), till (KASA) and shift (SMJENA).</summary>
+    Private Function PrometPoNacinuPlacanja(firma As String, ulaz As Dictionary(Of String, Object)) As DataSet
+        Dim odgovor As New DataSet("RMIzvjestaji1")
+        Dim t = odgovor.Tables.Add("PrometFakturaDT")
+        Dim poSkladistu = CInt(ulaz("Grupa")) = 0, poKasi = CInt(ulaz("Nula_BezDnevne")) >= 2
+        t.Columns.Add("DOK", If(poSkladistu, GetType(String), GetType(Date))) : t.Columns.Add("NALOG", If(poSkladistu, GetType(Date), GetType(String)))
+        t.Columns.Add("KORISNIK") : t.Columns.Add("KASA") : t.Columns.Add("SMJENA") : t.Columns.Add("PARTNER") : t.Columns.Add("MPV", GetType(Decimal))
+        Dim sklad = Convert.ToString(ulaz("nizSkladista")).Split(","c).Select(Function(x) x.Trim()).ToList()
+        Dim tekst = Function(r As DataRow, k As String) If(r Is Nothing OrElse Not r.Table.Columns.Contains(k), "", Convert.ToString(r(k)))
+        SyncLock _lock
+            Dim robno = Kept(firma, "Robno", False)
+            If robno Is Nothing OrElse Not robno.Tables.Contains("tblRMZag") Then Return odgovor
+            Dim zaglavlja = robno.Tables("tblRMZag").Rows.Cast(Of DataRow)().ToDictionary(Function(z) Convert.ToString(z("RMZ_ID")))
+            Dim placanja = Redovi(Kept(firma, "FaktSta", False)).Where(Function(x) x.Table.Columns.Contains("NP_NAZIV") AndAlso x.Table.Columns.Contains("RMZ_ID") AndAlso zaglavlja.ContainsKey(Convert.ToString(x("RMZ_ID")))).
+                Select(Function(x) Tuple.Create(x, zaglavlja(Convert.ToString(x("RMZ_ID"))))).
+                Where(Function(x) sklad.Contains(Convert.ToString(x.Item2("RMZ_SKLADISTE"))) AndAlso Not IsDBNull(x.Item2("RMZ_DATDOK")) AndAlso
+                                  CDate(x.Item2("RMZ_DATDOK")).Date >= CDate(ulaz("odDatum")).Date AndAlso CDate(x.Item2("RMZ_DATDOK")).Date <= CDate(ulaz("doDatum")).Date)
+            For Each g In placanja.GroupBy(Function(x) String.Join("|", tekst(x.Item2, "RMZ_SKLADISTE"), CDate(x.Item2("RMZ_DATDOK")).ToString("yyyyMMdd"), If(poKasi, tekst(x.Item2, "RMZ_USERID") & "|" & tekst(x.Item2, "RMZ_POS_KASA") & "|" & tekst(x.Item2, "RMZ_POS_SMJENA"), ""), tekst(x.Item1, "NP_NAZIV"))).OrderBy(Function(x) x.Key)
+                Dim z = g.First().Item2
+                Dim dan As Object = CDate(z("RMZ_DATDOK")).Date, skl As Object = tekst(z, "RMZ_SKLADISTE")
+                t.Rows.Add(If(poSkladistu, skl, dan), If(poSkladistu, dan, skl), If(poKasi, tekst(z, "RMZ_USERID"), ""), If(poKasi, tekst(z, "RMZ_POS_KASA"), ""), If(poKasi, tekst(z, "RMZ_POS_SMJENA"), ""),
+                           tekst(g.First().Item1, "NP_NAZIV"), g.Sum(Function(x) If(IsDBNull(x.Item1("RMZ_UPLATA")), 0D, Convert.ToDecimal(x.Item1("RMZ_UPLATA"), Globalization.CultureInfo.InvariantCulture))))
             Next
         End SyncLock
         Return odgovor

@@ -226,4 +226,25 @@ Public Class JobsIzvjestajiTests
                End Sub)
     End Sub
 
+    ' The turnover by payment method (btnMPFaktNacinPlacanja) over the till receipt (NaKasi): with no store ticked it warns;
+    ' by store, this month, the cash payment Gotovina 4.00 is listed.
+    <Fact>
+    Public Sub TurnoverByPaymentMethodSumsThePayments()
+        NaKasi(Sub(f)
+                   Dim n = Otvori(Of RMFaktureNacinPlacanjaUpitna)(f, f.rpMP, f.btnMPFaktNacinPlacanja)
+                   JobsInventureTests.Ucitana(n)
+                   Assert.Equal("2", Skladista(n.GVSkladista))
+                   Dim sklad = CType(GetType(RMFaktureNacinPlacanjaUpitna).GetField("selektiranSklad", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(n), GridCheckMarkSelection)
+                   sklad.ClearSelection()
+                   Assert.Equal(1, ZatvoriPoruke(Sub() Klik(n.btnPrintaj)))
+                   sklad.SelectRow(0, True)
+                   n.deOdDatuma.EditValue = New Date(Today.Year, Today.Month, 1)
+                   n.deDodatuma.EditValue = Today
+                   n.rgNacin.SelectedIndex = 0
+                   Dim redovi = JobsUpitiTests.Ispisano(n.btnPrintaj)
+                   Assert.Contains(redovi, Function(x) x.SequenceEqual({"Gotovina", FormatNumber(4D, 2)}))
+                   ZatvoriPoruke(Sub() n.Close())
+               End Sub)
+    End Sub
+
 End Class
