@@ -7,7 +7,8 @@ Imports Microsoft.Win32
 ' a receipt calculation and an invoice of goods are made through their screens (JobsUpitiTests.Dokumenti: warehouse 1,
 ' A1 10 in and 4 out at 2.00, A2 20 in and 10 out at 1.00), the stand-in cloud server (stubs/CloudServer, in-process)
 ' keeps them and works the report out of them (Izvjestaji.vb); the screen is opened from the ribbon (each page's item
-' lists its page's warehouses), once given a mistake its code checks, and its report's printed rows are read.
+' lists its page's warehouses), once given a mistake its code checks, and its report's printed rows are read. The
+' till's reports (shifts' turnover, payments) read a till receipt made through the till on JobsPOSTests' seeds (NaKasi).
 Public Class JobsIzvjestajiTests
     Implements IDisposable
 
