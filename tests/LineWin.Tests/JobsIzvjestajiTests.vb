@@ -228,7 +228,7 @@ Public Class JobsIzvjestajiTests
     End Sub
 
     ' The turnover by payment method (btnMPFaktNacinPlacanja) over the till receipt (NaKasi): with no store ticked it warns;
-    ' by store, this month, the cash payment Gotovina 4.00 is listed.
+    ' by store, this month, the cash payment Gotovina 4.00 is listed. The VP and PRO items list no store (till seeds: store 2).
     <Fact>
     Public Sub TurnoverByPaymentMethodSumsThePayments()
         NaKasi(Sub(f)
@@ -245,6 +245,12 @@ Public Class JobsIzvjestajiTests
                    Dim redovi = JobsUpitiTests.Ispisano(n.btnPrintaj)
                    Assert.Contains(redovi, Function(x) x.SequenceEqual({"Gotovina", FormatNumber(4D, 2)}))
                    ZatvoriPoruke(Sub() n.Close())
+                   For Each par In {Tuple.Create(CObj(f.rpVP), CObj(f.btnVPFaktNacinPlacanja)), Tuple.Create(CObj(f.rpPRO), CObj(f.btnPROFaktNacinPlacanja))}
+                       Dim q = Otvori(Of RMFaktureNacinPlacanjaUpitna)(f, par.Item1, par.Item2)
+                       JobsInventureTests.Ucitana(q)
+                       Assert.Equal("", Skladista(q.GVSkladista))
+                       ZatvoriPoruke(Sub() q.Close())
+                   Next
                End Sub)
     End Sub
 
