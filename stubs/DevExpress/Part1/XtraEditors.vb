@@ -1806,6 +1806,12 @@ Namespace DevExpress.XtraEditors
                     Controls.Add(b)
                 Next
                 If _selectedIndex >= _buttons.Count Then _selectedIndex = -1
+                ' A value given before its items (the designer sets EditValue first) selects its item once it is there.
+                If _selectedIndex < 0 AndAlso _editValue IsNot Nothing Then
+                    For i = 0 To _properties.Items.Count - 1
+                        If RepositoryItemLookUpEditBase.SameValue(_properties.Items(i).Value, _editValue) Then _selectedIndex = i : Exit For
+                    Next
+                End If
                 _syncing = True
                 If _selectedIndex >= 0 Then _buttons(_selectedIndex).Checked = True
                 _syncing = False
