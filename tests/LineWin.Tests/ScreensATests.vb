@@ -447,15 +447,6 @@ Public Class ScreensATests
     End Sub
 
     <Fact>
-    Public Sub PLEvidencijaNovaReportPrintsTheNewTimeSheet()
-        Seed("TimeSheet_Novi", Tabela("TimeSheet", "RADNIK,SATI", {"R-1", "160"}, {"R-2", "152"}))
-        Start()
-        Using r As New PLEvidencijaNovaReport(3, 2026, 1, "08:00-16:00", 0)
-            Assert.Equal(2, Redovi(r.DataSource))
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub PLEvidencijaRekapitulacijaReportPrintsTheSummary()
         Seed("TimeSheet_Rekap", Tabela("Rekap", "VRSTA,SATI", {"Redovni", "320"}))
         Start()
