@@ -327,7 +327,8 @@ Public Class NarudzbeDobavWizardRadN
 
             Dim sPoruka As String = String.Empty
             Try
-                Dim myView As DataView = dtSta.AsDataView
+                ' The table's own view (Mono's DataTableExtensions.AsDataView throws PlatformNotSupportedException).
+                Dim myView As DataView = New DataView(dtSta)
                 ' Rows floored to 0 by the rule are left out. ZANARUCIT is the only editable
                 ' column in GVSta, so values typed into the grid are what gets sent. If no row
                 ' passes, an empty table is still sent.

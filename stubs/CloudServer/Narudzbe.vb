@@ -6,11 +6,14 @@
 ' tblZbirneStaX each supplier's quantity and price of a line) is made from the checked baskets, takes more or gives one
 ' back, and when each line is dealt with is closed into one supplier order (kind 11, the ordered quantity in
 ' RMS_POS_UDIOZAVODA as the order screen keeps it) per supplier, in the first basket's warehouse.
+' The supplier order's wizard from the work orders (NarudzbeDobavWizardRadN) puts their material lines on the order
+' (NarudzbeDob_RadniNalog) and reads a warehouse's stock from the same kept lines (StanjeArtikalaSvihNaSkladistu).
 Partial Public Class Store
 
     ''' <summary>The answer of a consolidated-order operation, or Nothing for any other operation.</summary>
     Private Function ZbirneNarudzbe(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
         If op.Name = "NarudzbeDob_Auto" OrElse op.Name = "RM_NarudzbeDob_NaruciDoMax" Then Return NarudzbaPoPrijedlogu(op, firma, ulaz)
+        If op.Name = "NarudzbeDob_RadniNalog" OrElse op.Name = "StanjeArtikalaSvihNaSkladistu" Then Return IzRadnihNaloga(op, firma, ulaz)
         If Not (op.Name.StartsWith("ZbirneNar_") OrElse op.Name = "ZbirneNarSta_Narucivanje_Snimi") Then Return Nothing
         Dim vrijednost = Function(k As String) As Object
                              Dim v As Object = Nothing
@@ -283,6 +286,53 @@ Partial Public Class Store
                 End If
                 s("RMS_POS_UDIOZAVODA") = par.Value
             Next
+        End SyncLock
+        Return New Dictionary(Of String, Object) From {{"", ""}}
+    End Function
+
+    ''' <summary>
+    ''' The supplier order's wizard from the work orders (NarudzbeDobavWizardRadN). StanjeArtikalaSvihNaSkladistu: each
+    ''' article's stock in the warehouse (SkladID) up to the day (NaDan), as SIFRA, STANJE: the kept lines in less out
+    ''' (orders and pro-formas move none), of posted documents only when Knjizeno is 1 ("%": all). NarudzbeDob_RadniNalog:
+    ''' the material lines sent (DSSta: RMS_SIFRA, ZANARUCIT) put on the supplier order (ZagID), one line per article with
+    ''' the sum of what is to be ordered of it in RMS_POS_UDIOZAVODA (as the order screen keeps it; an article's line
+    ''' there takes the new quantity) and the price list's purchase price.
+    ''' </summary>
+    Private Function IzRadnihNaloga(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        Dim broj = Function(r As DataRow, k As String) If(r Is Nothing OrElse Not r.Table.Columns.Contains(k) OrElse IsDBNull(r(k)) OrElse Convert.ToString(r(k)) = "", 0D, Convert.ToDecimal(r(k), Globalization.CultureInfo.InvariantCulture))
+        Dim tekst = Function(r As DataRow, k As String) If(r Is Nothing OrElse Not r.Table.Columns.Contains(k) OrElse IsDBNull(r(k)), "", Convert.ToString(r(k)))
+        SyncLock _lock
+            Dim robno = Kept(firma, "Robno", True)
+            Dim rmz = RobnaTabela(robno, "tblRMZag"), rms = RobnaTabela(robno, "tblRMSta")
+            If op.Name = "StanjeArtikalaSvihNaSkladistu" Then
+                Dim samoKnjizeno = Convert.ToString(ulaz("Knjizeno")) = "1"
+                Dim zaglavlja = rmz.Rows.Cast(Of DataRow)().Where(Function(z) tekst(z, "RMZ_SKLADISTE") = Convert.ToString(ulaz("SkladID")) AndAlso Not {1, 3}.Contains(CInt(broj(z, "RMZ_VD")) \ 10) AndAlso
+                                                                     (IsDBNull(z("RMZ_DATDOK")) OrElse CDate(z("RMZ_DATDOK")).Date <= CDate(ulaz("NaDan")).Date) AndAlso
+                                                                     (Not samoKnjizeno OrElse {"1", "TRUE"}.Contains(tekst(z, "RMZ_KNJIZENO").ToUpperInvariant()))).Select(Function(z) Convert.ToString(z("RMZ_ID"))).ToList()
+                Dim ds As New DataSet("Stanje")
+                Dim t = ds.Tables.Add("Stanje")
+                t.Columns.Add("SIFRA") : t.Columns.Add("STANJE", GetType(Decimal))
+                For Each g In rms.Rows.Cast(Of DataRow)().Where(Function(s) zaglavlja.Contains(Convert.ToString(s("RMZ_ID")))).GroupBy(Function(s) Convert.ToString(s("RMS_SIFRA"))).OrderBy(Function(x) x.Key)
+                    t.Rows.Add(g.Key, g.Sum(Function(s) broj(s, "RMS_ULAZ") - broj(s, "RMS_IZLAZ")))
+                Next
+                Return New Dictionary(Of String, Object) From {{"", ds}}
+            End If
+            Dim narudzba = rmz.Rows.Cast(Of DataRow)().FirstOrDefault(Function(z) Convert.ToString(z("RMZ_ID")) = Convert.ToString(ulaz("ZagID")))
+            If narudzba Is Nothing Then Return New Dictionary(Of String, Object) From {{"", "ZagID " & Convert.ToString(ulaz("ZagID")) & "?"}}
+            Dim poslano = TryCast(ulaz("DSSta"), DataSet)
+            Dim cijene = Redovi(Kept(firma, "SkladCijene_Stream", False)).Where(Function(c) Convert.ToString(c("SKC_SKLADISTE")) = tekst(narudzba, "RMZ_SKLADISTE")).ToList()
+            If poslano IsNot Nothing AndAlso poslano.Tables.Count > 0 Then
+                For Each g In poslano.Tables(0).Rows.Cast(Of DataRow)().Where(Function(r) broj(r, "ZANARUCIT") > 0).GroupBy(Function(r) tekst(r, "RMS_SIFRA"))
+                    Dim s = rms.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("RMZ_ID")) = Convert.ToString(narudzba("RMZ_ID")) AndAlso Convert.ToString(x("RMS_SIFRA")) = g.Key)
+                    If s Is Nothing Then
+                        s = rms.NewRow()
+                        s(0) = NajveciId(robno) + 1 : s("RMZ_ID") = narudzba("RMZ_ID") : s("RMS_SIFRA") = g.Key
+                        s("RMS_NC") = broj(cijene.FirstOrDefault(Function(c) Convert.ToString(c("SKC_SIFRA")) = g.Key), "SKC_NC")
+                        rms.Rows.Add(s)
+                    End If
+                    s("RMS_POS_UDIOZAVODA") = g.Sum(Function(r) broj(r, "ZANARUCIT"))
+                Next
+            End If
         End SyncLock
         Return New Dictionary(Of String, Object) From {{"", ""}}
     End Function

@@ -1,0 +1,141 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports LineWin
+
+' The PRO page's remaining order and material jobs (issue 19): the supplier order made from the work orders' material
+' (NarudzbeDobavForm's btnIzRadnihNaloga, NarudzbeDobavWizardRadN), the material stock report (btnPROStanjeMaterijala)
+' and the contracts' realization (btnPROUgovori, RMUpitnaUgovoriZENDELOR). Opened from MainForm's ribbon against the
+' stand-in cloud server (stubs/CloudServer, in-process on 127.0.0.1), seeded as JobsNarudzbe2Tests (JobsUpitiTests'
+' warehouses, partners, articles and prices, two ways of payment); the work order and the supplier order are made
+' through their own screens. The licence flags GL_ROBNO and GL_PRO are set by the tests and put back.
+Public Class JobsNarudzbe3Tests
+    Implements IDisposable
+
+    Private ReadOnly server As CloudServer.Server
+    Private ReadOnly staro As Tuple(Of Short, Short)
+
+    Public Sub New()
+        Prijavi()
+        Dim folder = JobsUpitiTests.Podaci()
+        Dim placanja As New DataSet("NaciniPlacanja")
+        Dim t = placanja.Tables.Add("tblNaciniPlacanja")
+        For Each k In {"NP_ID", "NP_NAZIV", "NP_AKTIVNO", "NP_TIP"}
+            t.Columns.Add(k)
+        Next
+        t.Rows.Add(1, "Gotovina", 1, 1) : t.Rows.Add(2, "Virman", 1, 2)
+        placanja.WriteXml(Path.Combine(folder, "NaciniPlacanja.xml"), XmlWriteMode.IgnoreSchema)
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, folder, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+        staro = Tuple.Create(CShort(GL_ROBNO), CShort(GL_PRO))
+        GL_ROBNO = 1 : GL_PRO = 1
+        JobsUpitiTests.Ucitaj()
+        classNaciniPlacanja.QueueNaciniPlacanja(1)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        GL_ROBNO = staro.Item1 : GL_PRO = staro.Item2
+        server.Stop()
+    End Sub
+
+    ''' <summary>Runs the call; the first modal window of type T it opens is handed to the action after the tick (then
+    ''' closed if still open); the message boxes the action opens are closed. Gives how many were closed.</summary>
+    Private Shared Function Dijalog(Of T As Form)(ByVal poziv As Action, ByVal radnja As Action(Of T)) As Integer
+        Dim poruke = 0, greska As Exception = Nothing, dat As T = Nothing
+        Using tajmer As New Timer With {.Interval = 100}
+            AddHandler tajmer.Tick, Sub()
+                                        Dim f = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal)
+                                        If f Is Nothing OrElse f Is dat Then Exit Sub
+                                        If dat Is Nothing AndAlso TypeOf f Is T Then
+                                            dat = CType(f, T)
+                                            f.BeginInvoke(New Action(Sub()
+                                                                         Try
+                                                                             radnja(dat)
+                                                                         Catch ex As Exception
+                                                                             greska = ex
+                                                                         Finally
+                                                                             If Not dat.IsDisposed Then dat.Close()
+                                                                         End Try
+                                                                     End Sub))
+                                            Exit Sub
+                                        End If
+                                        poruke += 1
+                                        f.Close()
+                                    End Sub
+            tajmer.Start()
+            poziv()
+            tajmer.Stop()
+        End Using
+        If greska IsNot Nothing Then Throw New Exception("In the dialog", greska)
+        Return poruke
+    End Function
+
+    ' A work order of production warehouse 3 made through its screen: the product A1 10 and its material A2 15 and A1 9.
+    Private Shared Sub RadniNalog(ByVal f As MainForm)
+        Dim r = Otvori(Of RadniNalogForm)(f, f.rpPRO, f.btnPRORadniNalozi)
+        Dim h = r.Handle
+        JobsNarudzbeTests.Ucitana(r)
+        Assert.True(JobsProizvodnjaTests.Ucitan(r))
+        ZatvoriPoruke(Sub() Klik(r.btnNovoZaglavlje))
+        r.LookUpSkladistaNa.EditValue = 3S
+        Assert.Equal(1, JobsProizvodnjaTests.Proizvodi(Sub() Klik(r.btnNoviArtikal), "A1", 10D))
+        r.txtBroj.Text = "1"
+        Assert.True(JobsProizvodnjaTests.Ucitan(r))
+        Assert.Equal(0, ZatvoriPoruke(Sub() Klik(r.btnSnimiZag)))
+        Assert.True(SacekajDok(Function() r.GVZag.RowCount = 1 AndAlso CInt(r.GVZag.GetFocusedRowCellValue(r.colRMZ_ID)) > 0))
+        Assert.True(SacekajDok(Function() r.LookUpZaSifru.Properties.DataSource IsNot Nothing AndAlso CType(r.LookUpZaSifru.Properties.DataSource, DataTable).Rows.Count = 1))
+        ZatvoriPoruke(Sub() Klik(r.btnNovaStavka))
+        For Each m In {({"A2", 15D}), ({"A1", 9D})}
+            r.LookUpZaSifru.ItemIndex = 0
+            Assert.True(JobsNarudzbeTests.Unesi(r.txtSifra, CStr(m(0))))
+            r.ceKolicina.EditValue = m(1)
+            JobsNarudzbeTests.Tekstovi(Sub() Klik(r.btnSnimiSta))
+        Next
+        Assert.True(SacekajDok(Function() r.GVSta.RowCount = 2 AndAlso Enumerable.Range(0, 2).All(Function(i) CInt(r.GVSta.GetRowCellValue(i, r.colRMS_ID)) > 0)))
+        ZatvoriPoruke(Sub() Klik(r.btnOtkaziSta))
+        Sacekaj(5)
+        ZatvoriPoruke(Sub() r.Close())
+    End Sub
+
+    ' The supplier order from the work orders: a work order of warehouse 3 needs A2 15 and A1 9; a supplier order of D1 in
+    ' warehouse 3 opens the wizard on that warehouse's work orders; Next with none ticked warns; with the order ticked its
+    ' two material lines come with their stock (none posted: 0); the rule "less the main and the auxiliary warehouse's
+    ' stock" keeps 15 and 9, which Next puts on the supplier order (its lines read back: A1 9, A2 15).
+    <Fact>
+    Public Sub SupplierOrderFromWorkOrdersTakesTheirMaterialLines()
+        Using f As New MainForm
+            Dim h = f.Handle
+            RadniNalog(f)
+            Dim nar = JobsNarudzbeTests.Dobavljaca(f, f.rpPRO, f.btnPRONarudzbeDobavljaca)
+            Klik(nar.btnNovoZaglavlje)
+            JobsNarudzbeTests.Unesi(nar.txtDobavljac, "D1")
+            nar.LookUpSkladista.EditValue = 3
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(nar.btnSnimiZag)))
+            Assert.True(SacekajDok(Function() nar.GVZag.RowCount = 1 AndAlso CInt(nar.GVZag.GetFocusedRowCellValue(nar.colRMZ_ID)) > 0))
+            Dim nalozi = -1, poslano As String() = Nothing
+            Assert.Equal(1, Dijalog(Of NarudzbeDobavWizardRadN)(Sub() JobsDokumenti2Tests.KlikStavke(nar.btnIzRadnihNaloga),
+                                                                Sub(w)
+                                                                    nalozi = w.GVZagRN.RowCount
+                                                                    Klik(w.btnNext)
+                                                                    w.GVZagRN.SelectRow(0)
+                                                                    Klik(w.btnNext)
+                                                                    w.rgKolicinaNarudzbe.SelectedIndex = 2
+                                                                    poslano = CType(w.GCSta.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("RMS_SIFRA")) & "|" & String.Join("|", {"STANJE", "STANJE2", "ZANARUCIT"}.Select(Function(k) CDec(r(k)).ToString("0.##")))).OrderBy(Function(x) x).ToArray()
+                                                                    Klik(w.btnNext)
+                                                                End Sub))
+            Assert.Equal(1, nalozi)
+            Assert.Equal({"A1|0|0|9", "A2|0|0|15"}, poslano)
+            Sacekaj(5)
+            ZatvoriPoruke(Sub() nar.Close())
+        End Using
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim nar = JobsNarudzbeTests.Dobavljaca(f, f.rpPRO, f.btnPRONarudzbeDobavljaca)
+            Assert.True(SacekajDok(Function() nar.GVZag.RowCount = 1 AndAlso nar.GVSta.RowCount = 2))
+            Dim naruceno = Function(sifra As String) CDec(nar.GVSta.GetRowCellValue(nar.GVSta.LocateByValue(0, nar.colRMS_SIFRA, sifra), nar.colRMS_POS_UDIOZAVODA))
+            Assert.Equal({9D, 15D}, {naruceno("A1"), naruceno("A2")})
+            Sacekaj(5)
+            ZatvoriPoruke(Sub() nar.Close())
+        End Using
+    End Sub
+
+End Class
