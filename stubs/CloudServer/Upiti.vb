@@ -14,11 +14,28 @@
 ' (ReportInventuraStanje: each article's counted quantity in the chosen inventories, plus what came in and less what
 ' went out of the first one's warehouse after its day, up to the day asked) and the material used (Utrosak_Materijala_
 ' Proizvoda: the work orders' (kind 95) material lines in the period of one material, or of the products of one code,
-' each with its quantity and the product it is for with the product's quantity).
+' each with its quantity and the product it is for with the product's quantity); the contracts with customers and
+' suppliers the contracts' realization offers (UgovoriKupacaDobav_MRU: the kept contracts, Tenderi.vb, of both kinds with
+' their partner's name, the last saved first).
 Partial Public Class Store
 
     ''' <summary>The answer of one of these inquiries, or Nothing for any other operation.</summary>
     Private Function Upiti(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        If op.Name = "UgovoriKupacaDobav_MRU" Then
+            Dim pogled As New DataSet("Ugovori")
+            SyncLock _lock
+                Dim ugovori = Kept(firma, "TenderiZag", False)
+                Dim t = ugovori.Tables(0).Clone()
+                If Not t.Columns.Contains("P_NAZIV") Then t.Columns.Add("P_NAZIV")
+                pogled.Tables.Add(t)
+                For Each r In ugovori.Tables(0).Rows.Cast(Of DataRow)().OrderByDescending(Function(x) CInt(x("UG_ID")))
+                    t.ImportRow(r)
+                    Dim p = Redovi(Kept(firma, "Partneri", False)).FirstOrDefault(Function(x) Convert.ToString(x("P_SIFRA")) = Convert.ToString(r("UG_ZAKUPACID")))
+                    If p IsNot Nothing Then t.Rows(t.Rows.Count - 1)("P_NAZIV") = p("P_NAZIV")
+                Next
+            End SyncLock
+            Return New Dictionary(Of String, Object) From {{"", pogled}}
+        End If
         If Not {"Report_MinMax", "Report_TopArtikli", "Report_KarticeRM_Byte", "Report_TKU", "RM_KarticeRobe_Report_PS", "RM_KarticeRobe_Report_Sint_PS", "RM_Lista_Partnera", "Report_ProdajaPoKupcima", "PopulateGridInventuraStanje", "ReportInventuraStanje", "Utrosak_Materijala_Proizvoda"}.Contains(op.Name) Then Return Nothing
         If op.Name = "Report_KarticeRM_Byte" Then
             ' The cards' lines as Report_KarticeRM gives them (no code named: every article's).

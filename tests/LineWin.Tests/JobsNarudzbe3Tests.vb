@@ -138,4 +138,57 @@ Public Class JobsNarudzbe3Tests
         End Using
     End Sub
 
+    ' The contracts' realization (btnPROUgovori): a contract with the customer K1 and one with the supplier D1 saved through
+    ' their screens (ALUgovoriKupci, ALUgovoriDobavljaci); the realization offers both, the last saved first, with their
+    ' partners, and the production warehouse ticked; a reversed period warns, no contract ticked warns; with one ticked
+    ' the realization is asked for without a message (its columns are named nowhere in the program: not computed).
+    <Fact>
+    Public Sub ContractsRealizationOffersTheCustomersAndSuppliersContracts()
+        Using f As New MainForm
+            Dim h = f.Handle
+            For Each v In {Tuple.Create(CObj(f.ALUgovoriKupci), "K1"), Tuple.Create(CObj(f.ALUgovoriDobavljaci), "D1")}
+                Dim u = JobsAlatiTests.Pokreni(Of UgovoriTenderiForm)(f, f.rpALATI, v.Item1)
+                Assert.True(SacekajDok(Function() TypeOf u.GCZag.DataSource Is DataTable))
+                Klik(u.btnNovoZaglavlje)
+                u.txtBroj.Text = "UG-" & v.Item2
+                u.deDatum.EditValue = New Date(gUserGodina, 3, 1)
+                u.MRUNaslov.Text = "Godisnja isporuka"
+                JobsNarudzbeTests.Unesi(u.txtPartner, v.Item2)
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(u.btnSnimiZag)))
+                Assert.True(SacekajDok(Function() CInt(u.GVZag.GetRowCellValue(0, u.colUG_ID)) > 0))
+                u.Close()
+            Next
+            Dim z = Otvori(Of RMUpitnaUgovoriZENDELOR)(f, f.rpPRO, f.btnPROUgovori)
+            JobsNarudzbeTests.Ucitana(z)
+            Assert.Equal({"UG-D1|Dobavljac d.o.o.", "UG-K1|Kupac d.o.o."}, Enumerable.Range(0, z.gvUgovori.RowCount).Select(Function(i) CStr(z.gvUgovori.GetDataRow(i)("UG_BROJUGOVORA")) & "|" & CStr(z.gvUgovori.GetDataRow(i)("P_NAZIV"))).ToArray())
+            Assert.Equal({3}, z.gvSkladista.GetSelectedRows().Select(Function(i) CInt(z.gvSkladista.GetDataRow(i)("SKL_ID"))).ToArray())
+            z.dtOdDat.DateTime = Today.AddDays(1)
+            z.dtDoDat.DateTime = Today
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(z.btnUcitaj)))
+            z.dtOdDat.DateTime = New Date(Today.Year, 1, 1)
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(z.btnUcitaj)))
+            z.gvUgovori.SelectRow(1)
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(z.btnUcitaj)))
+            ZatvoriPoruke(Sub() z.Close())
+        End Using
+    End Sub
+
+    ' The material stock (btnPROStanjeMaterijala) opens the stock inquiry in its material mode on the production
+    ' warehouse, for today, with its five units (the article's own, kg, tonnes, pieces, m2). Its report is not asked for:
+    ' which part of the stock is used, unused and available, and the units' conversion, are named nowhere in the program.
+    <Fact>
+    Public Sub MaterialStockItemOpensItsInquiryOnTheProductionWarehouse()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim m = Otvori(Of RMKarticaUpitnaForm)(f, f.rpPRO, f.btnPROStanjeMaterijala)
+            JobsNarudzbeTests.Ucitana(m)
+            Assert.Equal(LR(1617), m.Text)
+            Assert.Equal({3}, Enumerable.Range(0, m.GView.RowCount).Select(Function(i) CInt(m.GView.GetRowCellValue(i, m.colSKL_ID))).ToArray())
+            Assert.Equal(Today, CDate(m.deNaDan.EditValue).Date)
+            Assert.Equal({0S, 1S, 2S, 3S, 4S}, CType(m.cboJM.Properties.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CShort(r("VM"))).ToArray())
+            Assert.Equal(0S, CShort(m.cboJM.EditValue))
+            ZatvoriPoruke(Sub() m.Close())
+        End Using
+    End Sub
+
 End Class
