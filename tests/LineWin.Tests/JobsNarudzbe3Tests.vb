@@ -191,4 +191,112 @@ Public Class JobsNarudzbe3Tests
         End Using
     End Sub
 
+    ''' <summary>Opens the inquiry from the PRO page's item (its Load run, no message), hands it to the check, closes it.</summary>
+    Private Shared Sub Upit(Of T As Form)(ByVal komanda As Func(Of MainForm, Object), ByVal provjera As Action(Of T))
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim u = Otvori(Of T)(f, f.rpPRO, komanda(f))
+            h = u.Handle
+            Assert.Equal(0, ZatvoriPoruke(Sub() JobsNarudzbeTests.Ucitana(u)))
+            provjera(u)
+            ZatvoriPoruke(Sub() u.Close())
+        End Using
+    End Sub
+
+    ''' <summary>The screen's own check-mark selection of that name (a private field).</summary>
+    Private Shared Function Oznake(ByVal forma As Form, ByVal ime As String) As GridCheckMarkSelection
+        Return CType(forma.GetType().GetField(ime, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(forma), GridCheckMarkSelection)
+    End Function
+
+    Private Shared Function Skladista(ByVal v As DevExpress.XtraGrid.Views.Grid.GridView) As Integer()
+        Return Enumerable.Range(0, v.RowCount).Select(Function(i) CInt(v.GetDataRow(i)("SKL_ID"))).ToArray()
+    End Function
+
+    ' The stock loss (btnPROKalo): the production warehouse listed and ticked; with no group ticked Print warns.
+    <Fact>
+    Public Sub StockLossInquiryWarnsOfNoGroupTicked()
+        Upit(Of RMKaloUpitna)(Function(f) f.btnPROKalo, Sub(u)
+                                                          Assert.Equal({3}, Skladista(u.GView))
+                                                          Assert.Equal(1, Oznake(u, "selektSklad").SelectedCount)
+                                                          Oznake(u, "selektGrupa").ClearSelection()
+                                                          Assert.Equal(1, ZatvoriPoruke(Sub() Klik(u.btnPrintaj)))
+                                                      End Sub)
+    End Sub
+
+    ' The old stock (btnPROStareZalihe): the production warehouse listed; with none ticked Print warns.
+    <Fact>
+    Public Sub OldStockInquiryWarnsOfNoWarehouseTicked()
+        Upit(Of RMStareZaliheUpitnaForm)(Function(f) f.btnPROStareZalihe, Sub(u)
+                                                                             Assert.Equal({3}, Skladista(u.GView))
+                                                                             Oznake(u, "selektSklad").ClearSelection()
+                                                                             Assert.Equal(1, ZatvoriPoruke(Sub() Klik(u.btnPrintaj)))
+                                                                         End Sub)
+    End Sub
+
+    ' The invoices by way of payment (btnPROFaktNacinPlacanja): the production warehouse listed; none ticked, Print warns.
+    <Fact>
+    Public Sub InvoicesByPaymentInquiryWarnsOfNoWarehouseTicked()
+        Upit(Of RMFaktureNacinPlacanjaUpitna)(Function(f) f.btnPROFaktNacinPlacanja, Sub(u)
+                                                                                        Assert.Equal({3}, Skladista(u.GVSkladista))
+                                                                                        Oznake(u, "selektiranSklad").ClearSelection()
+                                                                                        Assert.Equal(1, ZatvoriPoruke(Sub() Klik(u.btnPrintaj)))
+                                                                                    End Sub)
+    End Sub
+
+    ' The articles by producer (btnPROArtikliPoProizvodjacu): the production warehouse listed; no group ticked, Print warns.
+    <Fact>
+    Public Sub ArticlesByProducerInquiryWarnsOfNoGroupTicked()
+        Upit(Of ArtikliPoProizvodjacu)(Function(f) f.btnPROArtikliPoProizvodjacu, Sub(u)
+                                                                                     Assert.Equal({3}, Skladista(u.GView))
+                                                                                     Oznake(u, "selektGrupa").ClearSelection()
+                                                                                     Assert.Equal(1, ZatvoriPoruke(Sub() Klik(u.btnPrintaj)))
+                                                                                 End Sub)
+    End Sub
+
+    ' The realization (btnPRORealizacija): the production warehouse listed; no group selected, Print warns.
+    <Fact>
+    Public Sub RealizationInquiryWarnsOfNoGroupSelected()
+        Upit(Of RMRealizacijaUpitna)(Function(f) f.btnPRORealizacija, Sub(u)
+                                                                         Assert.Equal({3}, Skladista(u.GView))
+                                                                         u.gViewGrupe.ClearSelection()
+                                                                         Assert.Equal(1, ZatvoriPoruke(Sub() Klik(u.btnPrintaj)))
+                                                                     End Sub)
+    End Sub
+
+    ' The collective invoices (btnPROZbirneFakture): the production warehouse listed, the period of the month; without a
+    ' buyer Print warns. Its period is written day first (the program's users' regional format, set for the test).
+    <Fact>
+    Public Sub CollectiveInvoicesInquiryWarnsOfNoBuyer()
+        Dim kultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Try
+            Upit(Of RMZbirneFaktureUpitnaForm)(Function(f) f.btnPROZbirneFakture, Sub(u)
+                                                                                     Assert.Equal({3}, Skladista(u.GView))
+                                                                                     Assert.Equal(If(Today.Day > 10, Today.Month, Today.AddMonths(-1).Month), CDate(u.deOdDatuma.EditValue).Month)
+                                                                                     u.txtKupac.Text = ""
+                                                                                     Assert.Equal(1, ZatvoriPoruke(Sub() Klik(u.btnPrintaj)))
+                                                                                 End Sub)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = kultura
+        End Try
+    End Sub
+
+    ' The payments pivot by shift (btnPROPivotNacinPlacanja): without a warehouse chosen Refresh warns.
+    <Fact>
+    Public Sub PaymentsPivotWarnsOfNoWarehouse()
+        Upit(Of RMUpitnaPivotSmjene)(Function(f) f.btnPROPivotNacinPlacanja, Sub(u)
+                                                                                u.LookUpSkladista.EditValue = Nothing
+                                                                                Assert.Equal(1, ZatvoriPoruke(Sub() Klik(u.btnOsvjezi)))
+                                                                            End Sub)
+    End Sub
+
+    ' The posting orders of goods (btnPRONaloziKnjizenja): with no order selected Print warns.
+    <Fact>
+    Public Sub PostingOrdersInquiryWarnsOfNoOrderSelected()
+        Upit(Of RMUpitnaNaloziForm)(Function(f) f.btnPRONaloziKnjizenja, Sub(u)
+                                                                            u.gViewNalozi.ClearSelection()
+                                                                            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(u.btnPrintaj)))
+                                                                        End Sub)
+    End Sub
+
 End Class
