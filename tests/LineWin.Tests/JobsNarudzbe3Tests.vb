@@ -191,16 +191,23 @@ Public Class JobsNarudzbe3Tests
         End Using
     End Sub
 
-    ''' <summary>Opens the inquiry from the PRO page's item (its Load run, no message), hands it to the check, closes it.</summary>
+    ''' <summary>Opens the inquiry from the PRO page's item (its Load run, no message), hands it to the check, closes it.
+    ''' Some screens write their default dates day first: the program's users' regional format (set meanwhile).</summary>
     Private Shared Sub Upit(Of T As Form)(ByVal komanda As Func(Of MainForm, Object), ByVal provjera As Action(Of T))
-        Using f As New MainForm
-            Dim h = f.Handle
-            Dim u = Otvori(Of T)(f, f.rpPRO, komanda(f))
-            h = u.Handle
-            Assert.Equal(0, ZatvoriPoruke(Sub() JobsNarudzbeTests.Ucitana(u)))
-            provjera(u)
-            ZatvoriPoruke(Sub() u.Close())
-        End Using
+        Dim kultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Try
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim u = Otvori(Of T)(f, f.rpPRO, komanda(f))
+                h = u.Handle
+                Assert.Equal(0, ZatvoriPoruke(Sub() JobsNarudzbeTests.Ucitana(u)))
+                provjera(u)
+                ZatvoriPoruke(Sub() u.Close())
+            End Using
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = kultura
+        End Try
     End Sub
 
     ''' <summary>The screen's own check-mark selection of that name (a private field).</summary>
@@ -263,22 +270,16 @@ Public Class JobsNarudzbe3Tests
                                                                      End Sub)
     End Sub
 
-    ' The collective invoices (btnPROZbirneFakture): the production warehouse listed, the period of the month; without a
-    ' buyer Print warns. Its period is written day first (the program's users' regional format, set for the test).
+    ' The collective invoices (btnPROZbirneFakture): the production warehouse listed, the period of the month (of the
+    ' last one in its first ten days); without a buyer Print warns.
     <Fact>
     Public Sub CollectiveInvoicesInquiryWarnsOfNoBuyer()
-        Dim kultura = Threading.Thread.CurrentThread.CurrentCulture
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
-        Try
-            Upit(Of RMZbirneFaktureUpitnaForm)(Function(f) f.btnPROZbirneFakture, Sub(u)
-                                                                                     Assert.Equal({3}, Skladista(u.GView))
-                                                                                     Assert.Equal(If(Today.Day > 10, Today.Month, Today.AddMonths(-1).Month), CDate(u.deOdDatuma.EditValue).Month)
-                                                                                     u.txtKupac.Text = ""
-                                                                                     Assert.Equal(1, ZatvoriPoruke(Sub() Klik(u.btnPrintaj)))
-                                                                                 End Sub)
-        Finally
-            Threading.Thread.CurrentThread.CurrentCulture = kultura
-        End Try
+        Upit(Of RMZbirneFaktureUpitnaForm)(Function(f) f.btnPROZbirneFakture, Sub(u)
+                                                                                 Assert.Equal({3}, Skladista(u.GView))
+                                                                                 Assert.Equal(If(Today.Day > 10, Today.Month, Today.AddMonths(-1).Month), CDate(u.deOdDatuma.EditValue).Month)
+                                                                                 u.txtKupac.Text = ""
+                                                                                 Assert.Equal(1, ZatvoriPoruke(Sub() Klik(u.btnPrintaj)))
+                                                                             End Sub)
     End Sub
 
     ' The payments pivot by shift (btnPROPivotNacinPlacanja): without a warehouse chosen Refresh warns.
@@ -297,6 +298,40 @@ Public Class JobsNarudzbe3Tests
                                                                             u.gViewNalozi.ClearSelection()
                                                                             Assert.Equal(1, ZatvoriPoruke(Sub() Klik(u.btnPrintaj)))
                                                                         End Sub)
+    End Sub
+
+    ' The PRO page's report items whose report the stand-in does not compute (their services' answers are named nowhere in
+    ' the program) open their screen for the page: the norm against the actual (warehouse 3), FZO (every warehouse, all ticked), the expiry
+    ' dates, the article's sales, the article's info and the discounts (from 1 January to today).
+    <Fact>
+    Public Sub OtherReportItemsOfTheProductionPageOpenTheirScreen()
+        Upit(Of RMNormativStvarnoForm)(Function(f) f.btnPRONormativStvarno, Sub(u) Assert.Equal({3}, Skladista(u.GView)))
+        Upit(Of UpitnaFZOForm)(Function(f) f.btnPROFZO, Sub(u)
+                                                            Assert.Equal({1, 2, 3, 4}, Skladista(u.GView))
+                                                            Assert.Equal(4, Oznake(u, "selektSklad").SelectedCount)
+                                                        End Sub)
+        Upit(Of RMRokUpitna)(Function(f) f.btnPRORok, Sub(u) Assert.True(u.btnPrintaj.Enabled))
+        Upit(Of RMProdajaArtiklaForm)(Function(f) f.btnPROProdajaArtikla, Sub(u) Assert.True(u.btnOsvjezi.Enabled))
+        Upit(Of RMArtikalInfoForm)(Function(f) f.btnPROArtikalInfo, Sub(u) Assert.False(u.IsDisposed))
+        Upit(Of PopustiForm)(Function(f) f.btnPROPopusti, Sub(u)
+                                                              Assert.Equal(New Date(Today.Year, 1, 1), CDate(u.deOdDatuma.EditValue).Date)
+                                                              Assert.Equal(Today, CDate(u.deDodatuma.EditValue).Date)
+                                                          End Sub)
+    End Sub
+
+    ' The IKUL form (btnVPIKULObrazac): the wholesale warehouses listed; without an article's code Print warns.
+    <Fact>
+    Public Sub IkulFormWarnsOfNoArticleCode()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim u = Otvori(Of RMUpitna3PoljaForm)(f, f.rpVP, f.btnVPIKULObrazac)
+            h = u.Handle
+            Assert.Equal(0, ZatvoriPoruke(Sub() JobsNarudzbeTests.Ucitana(u)))
+            Assert.Equal({1, 4}, Skladista(u.GView))
+            u.txtSifra.Text = ""
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(u.btnPrintaj)))
+            ZatvoriPoruke(Sub() u.Close())
+        End Using
     End Sub
 
 End Class
