@@ -4,7 +4,8 @@
 ' articles (Report_TopArtikli: the invoices' lines of the warehouses in the period per article, by quantity, margin or
 ' margin percent) and the cards as a table (Report_KarticeRM_Byte: Report_KarticeRM's lines, of every article when no
 ' code is named, as the bytes of a data set) and the services' trade book (Report_TKU: each invoice of the warehouse in
-' the period with its service lines' retail value, per article group) and the goods' value cards (RM_KarticeRobe_Report_PS,
+' the period with its service lines' retail value, per article group), the goods' trade book (Report_TKV: each goods
+' document but orders and pro-formas, with its goods lines' value in and out, per article group) and the goods' value cards (RM_KarticeRobe_Report_PS,
 ' ..._Sint_PS: each line of the warehouses' articles of the chosen groups in the period, with its value in and out at
 ' the warehouses' price: selling for wholesale, retail for retail, purchase for production); the partners of a kind
 ' (RM_Lista_Partnera: those on documents whose partner account is of that account type, 152 buyers, 153 suppliers)
@@ -36,7 +37,7 @@ Partial Public Class Store
             End SyncLock
             Return New Dictionary(Of String, Object) From {{"", pogled}}
         End If
-        If Not {"Report_MinMax", "Report_TopArtikli", "Report_KarticeRM_Byte", "Report_TKU", "RM_KarticeRobe_Report_PS", "RM_KarticeRobe_Report_Sint_PS", "RM_Lista_Partnera", "Report_ProdajaPoKupcima", "PopulateGridInventuraStanje", "ReportInventuraStanje", "Utrosak_Materijala_Proizvoda"}.Contains(op.Name) Then Return Nothing
+        If Not {"Report_MinMax", "Report_TopArtikli", "Report_KarticeRM_Byte", "Report_TKU", "Report_TKV", "RM_KarticeRobe_Report_PS", "RM_KarticeRobe_Report_Sint_PS", "RM_Lista_Partnera", "Report_ProdajaPoKupcima", "PopulateGridInventuraStanje", "ReportInventuraStanje", "Utrosak_Materijala_Proizvoda"}.Contains(op.Name) Then Return Nothing
         If op.Name = "Report_KarticeRM_Byte" Then
             ' The cards' lines as Report_KarticeRM gives them (no code named: every article's).
             Dim plu = Convert.ToString(ulaz("NizSifriPlu")).Trim()
@@ -86,6 +87,34 @@ Partial Public Class Store
                     If stanje >= min AndAlso (max = 0 OrElse stanje <= max) Then Continue For
                     Dim a = artikal(sifra)
                     t.Rows.Add(sifra, polje(a, "ART_KATBR"), polje(a, "ART_NAZIV"), min, max, stanje)
+                Next
+                Return New Dictionary(Of String, Object) From {{"", izvjestaj}, {"sMessage", ""}}
+            End If
+            If op.Name = "Report_TKV" Then
+                ' The goods' trade book: each goods document (no orders, pro-formas) of the warehouse in the period, by date, with
+                ' its goods lines' (not services) value in (NV, VPV) and out (NV, discount, VPV) per article group.
+                Dim sklad = Convert.ToString(ulaz("Sklad")), odDana = CDate(ulaz("OdDat")).Date, doDana = CDate(ulaz("DoDat")).Date
+                Dim grupe = Redovi(Kept(firma, "GrupeArtikala", False))
+                Dim partneri = Redovi(Kept(firma, "Partneri", False))
+                t = izvjestaj.Tables.Add("RobnoTablica")
+                t.Columns.Add("RBR", GetType(Integer)) : t.Columns.Add("RMZ_DATDOK", GetType(Date))
+                For Each k In {"VDNaziv", "AGP_KATEGORIJA", "AGP_NAZIV"}
+                    t.Columns.Add(k)
+                Next
+                Dim vrijednosti = {"RMS_ULAZNV", "RMS_ULAZVPV", "RMS_IZLAZNV", "RMS_POPUSTV", "RMS_IZLAZVPV"}
+                For Each k In vrijednosti
+                    t.Columns.Add(k, GetType(Decimal))
+                Next
+                For Each g In stavke.Where(Function(s) Not {1, 3}.Contains(vrsta(s)) AndAlso skladiste(s) = sklad AndAlso datum(s) >= odDana AndAlso datum(s) <= doDana AndAlso Convert.ToString(polje(artikal(s("RMS_SIFRA")), "ART_VRSTA")) <> "347").
+                        GroupBy(Function(s) Tuple.Create(CInt(s("RMZ_ID")), Convert.ToString(polje(artikal(s("RMS_SIFRA")), "ART_GRUPA")))).OrderBy(Function(x) datum(x.First())).ThenBy(Function(x) x.Key.Item1)
+                    Dim z = zag(g.First())
+                    Dim grupa = grupe.FirstOrDefault(Function(x) Convert.ToString(x("AGP_ID")) = g.Key.Item2)
+                    Dim partner = partneri.FirstOrDefault(Function(x) Convert.ToString(x("P_SIFRA")) = Convert.ToString(polje(z, "RMZ_PARTNER")))
+                    Dim red = t.Rows.Add(t.Rows.Count + 1, z("RMZ_DATDOK"), Convert.ToString(polje(z, "RMZ_DOK")) & " " & Convert.ToString(If(IsDBNull(polje(partner, "P_NAZIV")), polje(z, "RMZ_PARTNER"), partner("P_NAZIV"))),
+                                         g.Key.Item2, polje(grupa, "AGP_NAZIV"))
+                    For Each k In vrijednosti
+                        red(k) = g.Sum(Function(s) broj(s, k))
+                    Next
                 Next
                 Return New Dictionary(Of String, Object) From {{"", izvjestaj}, {"sMessage", ""}}
             End If

@@ -24,6 +24,14 @@ Public Class JobsNarudzbe3Tests
         Next
         t.Rows.Add(1, "Gotovina", 1, 1) : t.Rows.Add(2, "Virman", 1, 2)
         placanja.WriteXml(Path.Combine(folder, "NaciniPlacanja.xml"), XmlWriteMode.IgnoreSchema)
+        ' The warehouses are kept at purchase prices (SKL_VPC 0), which the goods' trade book reads.
+        Dim sklad As New DataSet
+        sklad.ReadXml(Path.Combine(folder, "Sklad.xml"))
+        sklad.Tables(0).Columns.Add("SKL_VPC").DefaultValue = "0"
+        For Each r As DataRow In sklad.Tables(0).Rows
+            r("SKL_VPC") = "0"
+        Next
+        sklad.WriteXml(Path.Combine(folder, "Sklad.xml"), XmlWriteMode.IgnoreSchema)
         server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, folder, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
         server.Start()
         staro = Tuple.Create(CShort(GL_ROBNO), CShort(GL_PRO))
@@ -332,6 +340,32 @@ Public Class JobsNarudzbe3Tests
             Assert.Equal(1, ZatvoriPoruke(Sub() Klik(u.btnPrintaj)))
             ZatvoriPoruke(Sub() u.Close())
         End Using
+    End Sub
+
+    ' The goods' trade book (btnVPTKV): after JobsUpitiTests' receipt in warehouse 1 (A1 10, A2 20 from D1) and invoice to
+    ' K1 (A1 4 x 2.00, A2 10 x 1.00), the screen lists the wholesale warehouses; Print shows the book in a preview; its
+    ' rows are the two documents of group 1: the receipt in (purchase value 24, selling 34.10) and the invoice out (its
+    ' lines' purchase value 14, selling 18).
+    <Fact>
+    Public Sub GoodsTradeBookListsEachDocumentsValuesInAndOut()
+        JobsUpitiTests.Dokumenti()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim tk = Otvori(Of RMTrgKnjigeUpitnaForm)(f, f.rpVP, f.btnVPTKV)
+            h = tk.Handle
+            JobsNarudzbeTests.Ucitana(tk)
+            Assert.Equal({1, 4}, Skladista(tk.GView))
+            tk.deOdDatum.EditValue = New Date(Today.Year, Today.Month, 1)
+            tk.deDoDatum.EditValue = Today
+            Dim prije = Application.OpenForms.Count
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(tk.btnPrintaj)))
+            Assert.Equal(prije + 1, Application.OpenForms.Count)
+            Application.OpenForms.Cast(Of Form)().Last().Close()
+            ZatvoriPoruke(Sub() tk.Close())
+        End Using
+        Dim t = CType(New TKVReport(1, New Date(Today.Year, Today.Month, 1), Today, 0, False).DataSource, DataSet).Tables("RobnoTablica")
+        Dim vrijednosti = t.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("VDNaziv")) & "|" & CStr(r("AGP_NAZIV")) & "|" & String.Join("|", {"RMS_ULAZNV", "RMS_ULAZVPV", "RMS_IZLAZNV", "RMS_IZLAZVPV"}.Select(Function(k) CDec(r(k)).ToString("0.##")))).ToArray()
+        Assert.Equal({"1 Dobavljac d.o.o.|Namirnice|24|34.1|0|0", "000001 Kupac d.o.o.|Namirnice|0|0|14|18"}, vrijednosti)
     End Sub
 
 End Class
