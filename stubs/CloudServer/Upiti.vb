@@ -4,7 +4,8 @@
 ' articles (Report_TopArtikli: the invoices' lines of the warehouses in the period per article, by quantity, margin or
 ' margin percent) and the cards as a table (Report_KarticeRM_Byte: Report_KarticeRM's lines, of every article when no
 ' code is named, as the bytes of a data set) and the services' trade book (Report_TKU: each invoice of the warehouse in
-' the period with its service lines' retail value, per article group) and the goods' value cards (RM_KarticeRobe_Report_PS,
+' the period with its service lines' retail value, per article group), the goods' trade book (Report_TKV: each goods
+' document but orders and pro-formas, with its goods lines' value in and out, per article group) and the goods' value cards (RM_KarticeRobe_Report_PS,
 ' ..._Sint_PS: each line of the warehouses' articles of the chosen groups in the period, with its value in and out at
 ' the warehouses' price: selling for wholesale, retail for retail, purchase for production); the partners of a kind
 ' (RM_Lista_Partnera: those on documents whose partner account is of that account type, 152 buyers, 153 suppliers)
@@ -14,12 +15,29 @@
 ' (ReportInventuraStanje: each article's counted quantity in the chosen inventories, plus what came in and less what
 ' went out of the first one's warehouse after its day, up to the day asked) and the material used (Utrosak_Materijala_
 ' Proizvoda: the work orders' (kind 95) material lines in the period of one material, or of the products of one code,
-' each with its quantity and the product it is for with the product's quantity).
+' each with its quantity and the product it is for with the product's quantity); the contracts with customers and
+' suppliers the contracts' realization offers (UgovoriKupacaDobav_MRU: the kept contracts, Tenderi.vb, of both kinds with
+' their partner's name, the last saved first).
 Partial Public Class Store
 
     ''' <summary>The answer of one of these inquiries, or Nothing for any other operation.</summary>
     Private Function Upiti(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
-        If Not {"Report_MinMax", "Report_TopArtikli", "Report_KarticeRM_Byte", "Report_TKU", "RM_KarticeRobe_Report_PS", "RM_KarticeRobe_Report_Sint_PS", "RM_Lista_Partnera", "Report_ProdajaPoKupcima", "PopulateGridInventuraStanje", "ReportInventuraStanje", "Utrosak_Materijala_Proizvoda"}.Contains(op.Name) Then Return Nothing
+        If op.Name = "UgovoriKupacaDobav_MRU" Then
+            Dim pogled As New DataSet("Ugovori")
+            SyncLock _lock
+                Dim ugovori = Kept(firma, "TenderiZag", False)
+                Dim t = ugovori.Tables(0).Clone()
+                If Not t.Columns.Contains("P_NAZIV") Then t.Columns.Add("P_NAZIV")
+                pogled.Tables.Add(t)
+                For Each r In ugovori.Tables(0).Rows.Cast(Of DataRow)().OrderByDescending(Function(x) CInt(x("UG_ID")))
+                    t.ImportRow(r)
+                    Dim p = Redovi(Kept(firma, "Partneri", False)).FirstOrDefault(Function(x) Convert.ToString(x("P_SIFRA")) = Convert.ToString(r("UG_ZAKUPACID")))
+                    If p IsNot Nothing Then t.Rows(t.Rows.Count - 1)("P_NAZIV") = p("P_NAZIV")
+                Next
+            End SyncLock
+            Return New Dictionary(Of String, Object) From {{"", pogled}}
+        End If
+        If Not {"Report_MinMax", "Report_TopArtikli", "Report_KarticeRM_Byte", "Report_TKU", "Report_TKV", "RM_KarticeRobe_Report_PS", "RM_KarticeRobe_Report_Sint_PS", "RM_Lista_Partnera", "Report_ProdajaPoKupcima", "PopulateGridInventuraStanje", "ReportInventuraStanje", "Utrosak_Materijala_Proizvoda"}.Contains(op.Name) Then Return Nothing
         If op.Name = "Report_KarticeRM_Byte" Then
             ' The cards' lines as Report_KarticeRM gives them (no code named: every article's).
             Dim plu = Convert.ToString(ulaz("NizSifriPlu")).Trim()
@@ -69,6 +87,34 @@ Partial Public Class Store
                     If stanje >= min AndAlso (max = 0 OrElse stanje <= max) Then Continue For
                     Dim a = artikal(sifra)
                     t.Rows.Add(sifra, polje(a, "ART_KATBR"), polje(a, "ART_NAZIV"), min, max, stanje)
+                Next
+                Return New Dictionary(Of String, Object) From {{"", izvjestaj}, {"sMessage", ""}}
+            End If
+            If op.Name = "Report_TKV" Then
+                ' The goods' trade book: each goods document (no orders, pro-formas) of the warehouse in the period, by date, with
+                ' its goods lines' (not services) value in (NV, VPV) and out (NV, discount, VPV) per article group.
+                Dim sklad = Convert.ToString(ulaz("Sklad")), odDana = CDate(ulaz("OdDat")).Date, doDana = CDate(ulaz("DoDat")).Date
+                Dim grupe = Redovi(Kept(firma, "GrupeArtikala", False))
+                Dim partneri = Redovi(Kept(firma, "Partneri", False))
+                t = izvjestaj.Tables.Add("RobnoTablica")
+                t.Columns.Add("RBR", GetType(Integer)) : t.Columns.Add("RMZ_DATDOK", GetType(Date))
+                For Each k In {"VDNaziv", "AGP_KATEGORIJA", "AGP_NAZIV"}
+                    t.Columns.Add(k)
+                Next
+                Dim vrijednosti = {"RMS_ULAZNV", "RMS_ULAZVPV", "RMS_IZLAZNV", "RMS_POPUSTV", "RMS_IZLAZVPV"}
+                For Each k In vrijednosti
+                    t.Columns.Add(k, GetType(Decimal))
+                Next
+                For Each g In stavke.Where(Function(s) Not {1, 3}.Contains(vrsta(s)) AndAlso skladiste(s) = sklad AndAlso datum(s) >= odDana AndAlso datum(s) <= doDana AndAlso Convert.ToString(polje(artikal(s("RMS_SIFRA")), "ART_VRSTA")) <> "347").
+                        GroupBy(Function(s) Tuple.Create(CInt(s("RMZ_ID")), Convert.ToString(polje(artikal(s("RMS_SIFRA")), "ART_GRUPA")))).OrderBy(Function(x) datum(x.First())).ThenBy(Function(x) x.Key.Item1)
+                    Dim z = zag(g.First())
+                    Dim grupa = grupe.FirstOrDefault(Function(x) Convert.ToString(x("AGP_ID")) = g.Key.Item2)
+                    Dim partner = partneri.FirstOrDefault(Function(x) Convert.ToString(x("P_SIFRA")) = Convert.ToString(polje(z, "RMZ_PARTNER")))
+                    Dim red = t.Rows.Add(t.Rows.Count + 1, z("RMZ_DATDOK"), Convert.ToString(polje(z, "RMZ_DOK")) & " " & Convert.ToString(If(IsDBNull(polje(partner, "P_NAZIV")), polje(z, "RMZ_PARTNER"), partner("P_NAZIV"))),
+                                         g.Key.Item2, polje(grupa, "AGP_NAZIV"))
+                    For Each k In vrijednosti
+                        red(k) = g.Sum(Function(s) broj(s, k))
+                    Next
                 Next
                 Return New Dictionary(Of String, Object) From {{"", izvjestaj}, {"sMessage", ""}}
             End If
