@@ -63,8 +63,10 @@ Partial Public Class classGKDnevni
     End Sub
 
     ''' <summary>
-    ''' The posting schemes as VM (SH_ID) and DM (SH_TEMPLATE); SamoAktivne leaves out the closed
-    ''' ones (SH_AKTIVNO), Vrsta (SH_SHEMA) limits them to one kind, -1 every kind.
+    ''' The posting schemes as VM (SH_ID) and DM (SH_TEMPLATE); Vrsta limits them to one kind, -1 every
+    ''' kind. The kind is SH_AKTIVNO (0 KIF, 1 KUF), as the scheme screen saves it and the imports match
+    ''' it; SH_SHEMA is the posting's description text. No column marks a scheme closed, so SamoAktivne
+    ''' leaves none out.
     ''' </summary>
     Friend Shared Function PopulateLookUpShemaAll(ByVal SamoAktivne As Boolean, ByVal Vrsta As Integer) As DataTable
         Dim dt As New DataTable("Sheme")
@@ -72,8 +74,7 @@ Partial Public Class classGKDnevni
         dt.Columns.Add("DM", GetType(String))
         If cacheSchema Is Nothing OrElse cacheSchema.Columns.Count = 0 Then Return dt
         Dim filter As New List(Of String)
-        If SamoAktivne Then filter.Add("SH_AKTIVNO <> 0")
-        If Vrsta <> -1 Then filter.Add("SH_SHEMA = " & Vrsta)
+        If Vrsta <> -1 Then filter.Add("SH_AKTIVNO = " & Vrsta)
         Dim dv As New DataView(cacheSchema)
         dv.RowFilter = String.Join(" AND ", filter)
         dv.Sort = "SH_TEMPLATE"

@@ -18,12 +18,12 @@ Partial Public Class Store
     Private Shared ReadOnly Snimanja As String() = {"Snimi", "Save", "Insert", "Update", "Izmjeni", "Dodaj", "Add", "Set", "Upisi", "Kreiraj", "Create", "Spremi", "Razmjena"}
     Private Shared ReadOnly Citanja As String() = {"Get", "Load", "Refresh", "Grid", "Lista", "Populate", "Popis", "Read", "Ucitaj", "Vrati", "Prikazi", "Show", "Daj", "Select"}
     ' Families whose save and read the contracts name apart (Snimi_Artikal and Refresh_Artikli, Snimi_VrstaNaloga and
-    ' Refresh_VrsteNaloga, Snimi_Politike and DownloadPolitike): one kept family.
+    ' Refresh_VrsteNaloga, Snimi_Politike and DownloadPolitike, SnimiShemuKnjizenja and Refresh_Sheme): one kept family.
     Private Shared ReadOnly IstaPorodica As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase) From {
         {"Artikal", "Artikli"}, {"GridNormativiZag", "ZagNormativi"}, {"GridNormativiSta", "StaNormativi"}, {"Cijena", "SkladCijene_Stream"}, {"StalnaSredstva", "Stalna"},
         {"VrstaNaloga", "VrsteNaloga"}, {"Drzava", "Drzave"}, {"NacinPlacanja", "NaciniPlacanja"}, {"ArtikliGrupe", "GrupeArtikala"},
         {"Politike", "DownloadPolitike"}, {"Politike_New_DT", "DownloadPolitike"}, {"GrupuKarticu", "GrupeKartica"},
-        {"NormeMat", "NormeMaterijal"}, {"NormeMas", "NormeMasine"}}
+        {"NormeMat", "NormeMaterijal"}, {"NormeMas", "NormeMasine"}, {"ShemuKnjizenja", "Sheme"}}
 
     ' company -> family -> kept data
     Private ReadOnly _podaci As New Dictionary(Of String, Dictionary(Of String, DataSet))(StringComparer.OrdinalIgnoreCase)
