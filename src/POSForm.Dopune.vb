@@ -695,6 +695,7 @@ Partial Public Class POSForm
         drProdavnica = classSklad.cacheSklad.Rows.Find(GetKasa.Skladiste)
         If drSkladPOS IsNot Nothing Then myVS = CType(drSkladPOS("POS_VRSTA_SKLADISTA"), VrsteSkladista)
         bFiskalizacijaOK = (FiskVrstaG <> FiskalniPrinter.NEPOSTOJECI)
+        If Not radOnemogucen Then SlusajOdgovorFiskalnogUredjaja()
         BindOsnovniGrid()
         ' The articles list of the till's store (the articles of the groups shown on the till, with their group colour).
         If Not radOnemogucen Then GCArtikli.DataSource = classCjenovnik.PopulateArtikliPOS_LINQ(GetKasa.Skladiste)
@@ -705,7 +706,8 @@ Partial Public Class POSForm
     ''' <summary>
     ''' The sale: the receipt, paid in full in the store's default way of payment, is saved as the till's retail
     ''' invoice (classPOSKasa.SnimiRacunSync, as the touch till saves a bill) and printed on the till's fiscal
-    ''' device (the DOS text receipt is the one POSForm prints itself); then the next receipt starts empty.
+    ''' device (the DOS text receipt, or the command file of a device whose reply fswIn reads); then the next
+    ''' receipt starts empty.
     ''' </summary>
     Private Sub PrintProc()
         If radOnemogucen OrElse GCC.DataSource Is Nothing OrElse CType(GCC.DataSource, DataTable).Rows.Count = 0 Then Exit Sub
@@ -727,6 +729,7 @@ Partial Public Class POSForm
         If zagID <= 0 Then Exit Sub
         Dim strErr As String = ""
         If FiskVrstaG = FiskalniPrinter.DOS Then PrintRacuna_DOS(noviDok, strErr, 0D)
+        If fswIn IsNot Nothing Then PrintRacuna_Fiskalni(zagID, noviDok, strErr)
         If strErr <> "" Then ErrorMessage(strErr)
         BindOsnovniGrid()
         PostaviIznos(0D)
@@ -754,6 +757,7 @@ Partial Public Class POSForm
     ''' <summary>A closed till frees MainForm's single instance, so the ribbon opens it again (as POSFormV3 does).</summary>
     Private Sub POSForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
         fPOSKasa = Nothing
+        If fswIn IsNot Nothing Then fswIn.Dispose()
     End Sub
 
     ''' <summary>
@@ -871,6 +875,124 @@ Partial Public Class POSForm
         ceIznos2.EditValue = FMDec(sta.P29_RMS_IZLAZMPV, 2)
         sta.Dispose()
     End Sub
+#End Region
+
+#Region "Fiskalni uredjaji: racun i odgovor"
+
+    ''' <summary>
+    ''' The reply reader of a fiscal device that answers in a file (as TouchPOSForm's SlusajOdgovor*FiskalnihPrintera):
+    ''' fswIn watches the device's reply folder (FiskalnePostavke's infolder) for Odgovor.txt of an NSC or Config printer
+    ''' or the *.eln of an ERP one from the till's start; _SlusamKojiTipUredjaja chooses the reply's layout.
+    ''' </summary>
+    Private Sub SlusajOdgovorFiskalnogUredjaja()
+        Dim filter As String = Nothing
+        Select Case FiskVrstaG
+            Case FiskalniPrinter.NSC, FiskalniPrinter.CONFIG : filter = "Odgovor.txt" : _SlusamKojiTipUredjaja = 0
+            Case FiskalniPrinter.ERP : filter = "*.eln" : _SlusamKojiTipUredjaja = 1
+        End Select
+        If filter Is Nothing OrElse gDTFikalni Is Nothing OrElse gDTFikalni.Rows.Count = 0 Then Exit Sub
+        If String.IsNullOrEmpty(NullToPrazno(gDTFikalni.Rows(0)("infolder"))) Then
+            WarningMessage("GREŠKA:Nije definiran direktorij gdje fiskalni uređaj ostavlja fajlove odgovora!")
+            Exit Sub
+        End If
+        dir_Provjere = New IO.DirectoryInfo(NullToPrazno(gDTFikalni.Rows(0)("infolder")))
+        If Not dir_Provjere.Exists Then
+            WarningMessage("GREŠKA:Ne postoji definirani direktorij za odgovore fiskalnog uređaja!")
+            Exit Sub
+        End If
+        fswIn = New IO.FileSystemWatcher(dir_Provjere.FullName, filter) With {.IncludeSubdirectories = False, .EnableRaisingEvents = True}
+    End Sub
+
+    ''' <summary>
+    ''' Prints the saved receipt uZagID on the till's NSC, Config or ERP printer through its command file, cash for the
+    ''' whole amount (the store's default way of payment); the receipt number comes back in the device's reply.
+    ''' </summary>
+    Private Sub PrintRacuna_Fiskalni(ByVal uZagID As Integer, ByVal BrojRacuna As String, ByRef sMessage As String)
+        _uFAZID = uZagID
+        _JeLiReklamirani = False
+        Dim DTNP As New DataTable("NP")
+        DTNP.Columns.Add("TIP", GetType(Short))
+        DTNP.Columns.Add("UPLATA", GetType(Decimal))
+        DTNP.Rows.Add(0S, FMDec(CDec(colRMS_IZLAZMPV.SummaryItem.SummaryValue.ToString), 2))
+        Dim stavke As DataTable = CType(GCC.DataSource, DataTable)
+        If FiskVrstaG = FiskalniPrinter.ERP Then
+            cERP = New classERPTXT
+            cERP.PrintRacunaPOS(myKupac, "", stavke, DTNP, BrojRacuna, "", sMessage)
+            cERP.Dispose()
+        Else
+            cCONFIG = If(FiskVrstaG = FiskalniPrinter.NSC, New classNSCtxt, New classConfig)
+            cCONFIG.PrintRacunaPOS(myKupac, "", stavke, DTNP, NullToPrazno(gDTFikalni.Rows(0)("model")), BrojRacuna, "", sMessage)
+            cCONFIG.Dispose()
+        End If
+        ' A send that failed gets no reply.
+        If Not String.IsNullOrEmpty(sMessage) Then _uFAZID = 0
+    End Sub
+
+    ''' <summary>
+    ''' The device's reply file, whether it is written, made or renamed into place: read once it has content (the device
+    ''' may still be writing), and the receipt number in it (as TouchPOSForm's fswIn_Changed reads it) goes into the
+    ''' receipt waiting for it, on the form's thread. A watcher raises several events for one write; only the first
+    ''' reply serves the receipt. A reply without a number leaves the receipt without its BF.
+    ''' </summary>
+    Private Sub fswIn_Changed(ByVal sender As Object, ByVal e As IO.FileSystemEventArgs) Handles fswIn.Changed, fswIn.Created, fswIn.Renamed
+        If _uFAZID <= 0 Then Exit Sub
+        Dim sadrzajFajla As String = ""
+        For brojacProvjera As Integer = 1 To 10
+            Try
+                sadrzajFajla = IO.File.ReadAllText(e.FullPath)
+            Catch ex As Exception
+                ErrorLog("clasaFiskalnihSlusanja", "fswIn_Changed", String.Format("{0}---{1}", brojacProvjera, ex.Message))
+            End Try
+            If sadrzajFajla <> "" Then Exit For
+            System.Threading.Thread.Sleep(200)
+        Next
+        If sadrzajFajla = "" Then Exit Sub
+        Dim BF As String = BFIzOdgovora(sadrzajFajla)
+        Dim uZagID As Integer = System.Threading.Interlocked.Exchange(_uFAZID, 0)
+        If uZagID <= 0 Then Exit Sub
+        If BF = "" Then
+            Me.BeginInvoke(New AccessFormMarshalDelegate(AddressOf PorukaBezBF), "Nema odgovora za odštampani BF! Račun se snimio bez BF-a.")
+            Exit Sub
+        End If
+        If _SetBFCallback Is Nothing Then _SetBFCallback = AddressOf UbaciBFuFakturu
+        Me.Invoke(_SetBFCallback, New Object() {uZagID, Integer.Parse(BF)})
+    End Sub
+
+    Private Sub PorukaBezBF(ByVal tekst As String)
+        WarningMessage(tekst)
+    End Sub
+
+    ''' <summary>
+    ''' The receipt number in a device's reply, as TouchPOSForm's fswIn_Changed finds it: NSC/Config (0) in the reply to
+    ''' command 56 between the first and the last comma after its ";" ("56,1,...;0,1234,5;" gives 1234); ERP (1) after
+    ''' "BF:" unless the reply is an ERROR:. Empty when there is none.
+    ''' </summary>
+    Private Function BFIzOdgovora(ByVal sadrzajFajla As String) As String
+        If _SlusamKojiTipUredjaja = 1 Then
+            Dim indexBf As Integer = sadrzajFajla.IndexOf("BF:")
+            If sadrzajFajla.Contains("ERROR:") OrElse indexBf = -1 Then Return ""
+            Return sadrzajFajla.Substring(indexBf + 3).Trim
+        End If
+        Dim index56 As Integer = sadrzajFajla.IndexOf("56,1,")
+        If index56 = -1 Then Return ""
+        Dim podstring As String = sadrzajFajla.Substring(index56)
+        If podstring.IndexOf(";") = -1 Then Return ""
+        Dim prviGrubi As String = podstring.Substring(podstring.IndexOf(";") + 1)
+        Dim IndexPrvogZareza As Integer = prviGrubi.IndexOf(",")
+        Dim IndexZadnjegZareza As Integer = prviGrubi.LastIndexOf(",")
+        If IndexPrvogZareza = -1 OrElse IndexZadnjegZareza <= IndexPrvogZareza Then Return ""
+        Return prviGrubi.Substring(IndexPrvogZareza + 1, IndexZadnjegZareza - IndexPrvogZareza - 1)
+    End Function
+
+    ''' <summary>Writes BF into the receipt uZagID, in the till's local or the central database (as TouchPOSForm's).</summary>
+    Private Sub UbaciBFuFakturu(ByVal uZagID As Integer, ByVal BF As Integer)
+        If POSKasaLokalniSQL Then
+            classRMZag.Faktura_UbaciBF_LokalniSQL_POS(uZagID, BF)
+        Else
+            classRMZag.Faktura_UbaciBF(uZagID, BF)
+        End If
+    End Sub
+
 #End Region
 
 End Class

@@ -18,4 +18,20 @@ Partial Public Class Store
         t.Rows.Add(red)
     End Sub
 
+    ''' <summary>
+    ''' The fiscal receipt number a till got from its printer (CloudRM Fakture_UbaciBF) goes into the kept receipt header
+    ''' FazID as its RMZ_BF.
+    ''' </summary>
+    Private Function BrojFiskalnogRacuna(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        If op.Name <> "Fakture_UbaciBF" Then Return Nothing
+        SyncLock _lock
+            Dim t = RobnaTabela(Kept(firma, "Robno", True), "tblRMZag")
+            If Not t.Columns.Contains("RMZ_BF") Then t.Columns.Add("RMZ_BF")
+            For Each r As DataRow In t.Select("RMZ_ID = " & CInt(ulaz("FazID")))
+                r("RMZ_BF") = Convert.ToString(ulaz("BF"))
+            Next
+        End SyncLock
+        Return New Dictionary(Of String, Object)
+    End Function
+
 End Class

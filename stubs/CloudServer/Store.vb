@@ -210,6 +210,7 @@ Partial Public Class Store
                 Case "GK_SS_PocStanje_Byte", "GK_SS_PocStanje_Byte_ObrJed" : If CInt(ulaz("iVrsta")) = 1 Then Return New Dictionary(Of String, Object) From {{"", Zip.Spakuj(PocetnoStanje(firma, CInt(Val(ulaz("xGodina"))), op.Name.EndsWith("ObrJed")))}, {"sMessage", ""}}
             End Select
         End If
+        Dim bf = BrojFiskalnogRacuna(op, firma, ulaz) : If bf IsNot Nothing Then Return bf
         ' A till's receipt (CloudRMPOS SaveZag): the server makes the header's id, which the receipt's lines take (kept as
         ' the goods documents' lines, Roba.vb, which the invoice lines' read gives back) and its payments (family FaktSta).
         If op.Contract = "ICloudRMPOS" AndAlso op.Name = "SaveZag" Then
