@@ -172,6 +172,7 @@ Partial Public Class Store
         ' The goods documents' headers and lines (Roba.vb).
         Dim roba = Robno(op, firma, ulaz)
         If roba IsNot Nothing Then Return roba
+        Dim kontrola = Kontrole(op, firma, ulaz) : If kontrola IsNot Nothing Then Return kontrola ' the tools page's controls (Kontrole.vb)
         ' The tools page's jobs (Alati.vb).
         Dim alat = Alati(op, firma, ulaz)
         If alat IsNot Nothing Then Return alat

@@ -1,0 +1,144 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports LineWin
+
+' The controls of the AL page (ALKontole) and more tools' jobs: the ribbon click of MainForm opens the screen, and the
+' stand-in cloud server (stubs/CloudServer, in-process on 127.0.0.1; the controls in Kontrole.vb) answers from what was
+' kept. The start and seed are JobsKnjizenjeTests' (warehouse 1, buyer K1, A1 and A2 with their prices, order type 10),
+' so that a wholesale invoice can be saved and posted as the program does it.
+Public Class JobsAlati3Tests
+    Implements IDisposable
+
+    Private ReadOnly server As CloudServer.Server
+
+    Public Sub New()
+        Prijavi()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, JobsKnjizenjeTests.Podaci(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        server.Stop()
+    End Sub
+
+    ''' <summary>The rows of a grid's table as "a|b|..." of the columns named, sorted.</summary>
+    Private Shared Function Redovi(ByVal izvor As Object, ParamArray kolone As String()) As String()
+        Dim t = If(TypeOf izvor Is DataView, CType(izvor, DataView).ToTable(), CType(izvor, DataTable))
+        Return t.Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", kolone.Select(Function(k) If(TypeOf r(k) Is Decimal, CDec(r(k)).ToString("0.00", Globalization.CultureInfo.InvariantCulture), Convert.ToString(r(k)))))).OrderBy(Function(x) x).ToArray()
+    End Function
+
+    ''' <summary>Signs in the codes, then a posted wholesale invoice of K1 (A1 2 x 10 at NC 8, A2 3 x 5 at NC 4: gross 40.95) on order 10-2, as JobsKnjizenjeTests posts it; runs the test with the main window.</summary>
+    Private Shared Sub SProknjizenomFakturom(ByVal test As Action(Of MainForm))
+        JobsKnjizenjeTests.Sifre()
+        Dim staro = GL_PRO
+        GL_PRO = 1
+        Try
+            Using f As New MainForm
+                Dim h = f.Handle
+                JobsKnjizenjeTests.ProknjizenaVPFaktura(f)
+                test(f)
+            End Using
+        Finally
+            GL_PRO = staro
+        End Try
+    End Sub
+
+    ' The control of purchase prices (ALKontole -> ALKontole_UprisjecenjeNC -> UprosjecenjeNC) of the posted invoice: as
+    ' its help text says, only orders and lines of margin zero or below are listed (none), all orders give 10-2, all
+    ' lines its two lines; the price list's NC is taken as the new NC and Calc sums the outgoing value 2 x 8 + 3 x 4.
+    <Fact>
+    Public Sub PurchasePriceControlListsThePostedOrderAndItsLinesWithThePriceListsNc()
+        SProknjizenomFakturom(Sub(f)
+                                  Dim u = JobsAlatiTests.Pokreni(Of UprosjecenjeNC)(f, f.rpALATI, f.ALKontole_UprisjecenjeNC)
+                                  Assert.Equal(0, u.GViewTree.RowCount)
+                                  u.cbSviNalozi.Checked = True
+                                  Assert.Equal({"10|2"}, Redovi(u.GCCTree.DataSource, "RMZ_VN", "RMZ_NALOG"))
+                                  Assert.Equal(0, u.GView.RowCount)
+                                  u.cbSveStavke.Checked = True
+                                  Assert.Equal({"A1|Mlijeko|2.00|8.00|10.00", "A2|Hljeb|3.00|4.00|5.00"}, Redovi(u.GControl.DataSource, "RMS_SIFRA", "ART_NAZIV", "RMS_IZLAZ", "RMS_NC", "RMS_VPC"))
+                                  u.rbNC.SelectedIndex = 1
+                                  Assert.Equal({8D, 4D}, Enumerable.Range(0, 2).Select(Function(i) CDec(u.GView.GetRowCellValue(i, u.colNovaNC))).OrderByDescending(Function(x) x).ToArray())
+                                  Klik(u.cmdCalc)
+                                  Assert.Contains("NV Izlaz   :" & FormatNumber(28, 2).PadLeft(12), u.lblTotal.Text)
+                                  u.Close()
+                              End Sub)
+    End Sub
+
+    ' The control of goods against the ledger (ALKontole -> ALKontroleRM_GK -> AL_KontrolaRMGK): the year's orders give
+    ' 10-2 with the buyer's account balanced against the invoice's gross; January shows nothing, this month the order;
+    ' its details (AL_KontrolaRMGK2) list the order's three ledger lines and its invoice with the value out.
+    <Fact>
+    Public Sub GoodsAgainstLedgerControlComparesThePostedOrderWithItsInvoice()
+        SProknjizenomFakturom(Sub(f)
+                                  Dim k = JobsAlatiTests.Pokreni(Of AL_KontrolaRMGK)(f, f.rpALATI, f.ALKontroleRM_GK)
+                                  Klik(k.btnNalozi)
+                                  Assert.Equal({"10|2|2110|40.95|40.95|0.00|21"}, Redovi(k.GridControl2.DataSource, "VN", "NALOG", "KONTO", "GK", "RM", "RAZLIKA", "VRSTA"))
+                                  k.cboMjesec.SelectedIndex = 0
+                                  Klik(k.btnPrikazi)
+                                  Assert.Equal(If(Now.Month = 1, 1, 0), k.GridView2.RowCount)
+                                  k.cboMjesec.SelectedIndex = Now.Month - 1
+                                  Klik(k.btnPrikazi)
+                                  Assert.Equal(1, k.GridView2.RowCount)
+                                  Klik(k.btnDetalji)
+                                  Dim d = f.MdiChildren.OfType(Of AL_KontrolaRMGK2)().Single()
+                                  JobsAlatiTests.Ucitaj(d)
+                                  Assert.Equal({"2110|40.95|0.00", "4700|0.00|5.95", "6120|0.00|35.00"}, Redovi(d.GCGK.DataSource, "GKM_KONTO", "GKM_DUGUJE", "GKM_POTRAZUJE"))
+                                  Assert.Equal({"000001|21|28.00|40.95"}, Redovi(d.GCRM.DataSource, "RMZ_DOK", "RMZ_VD", "IZLAZNV", "IZLAZMPV"))
+                                  d.Close()
+                                  k.Close()
+                              End Sub)
+    End Sub
+
+    ' The payments' control (ALKontole -> ALKontole_UplateMP -> FaktureNPForm): the posted invoice has no payment kept, so
+    ' its order and the invoice (bill 40.95, paid 0) are listed.
+    <Fact>
+    Public Sub PaymentsControlListsThePostedInvoiceWithoutPayments()
+        SProknjizenomFakturom(Sub(f)
+                                  Dim n = JobsAlatiTests.Pokreni(Of FaktureNPForm)(f, f.rpALATI, f.ALKontole_UplateMP)
+                                  Assert.Equal({"10|2"}, Redovi(n.GCCTree.DataSource, "RMZ_VN", "RMZ_NALOG"))
+                                  Assert.Equal({"000001|K1|40.95|0.00"}, Redovi(n.GControl.DataSource, "RMZ_DOK", "RMZ_PARTNER", "Racun", "Uplate"))
+                                  n.Close()
+                              End Sub)
+    End Sub
+
+    ' The invoices against pro-formas (ALKontole -> ALKontole_FaktPred -> FakturePredacuniKontrola): the posted invoice is
+    ' listed with no pro-forma made out to it; the other way round there is no pro-forma, and so no invoice.
+    <Fact>
+    Public Sub InvoicesAgainstProFormasListTheInvoiceWithoutAProForma()
+        SProknjizenomFakturom(Sub(f)
+                                  Dim p = JobsAlatiTests.Pokreni(Of FakturePredacuniKontrola)(f, f.rpALATI, f.ALKontole_FaktPred)
+                                  Assert.Equal({"000001|K1|1"}, Redovi(p.GCFAZ.DataSource, "RMZ_DOK", "RMZ_PARTNER", "RMZ_SKLADISTE"))
+                                  Assert.Equal(0, p.GVPRED.RowCount)
+                                  p.chkObrnuto.Checked = True
+                                  Assert.Equal(0, p.GVPRED.RowCount)
+                                  Assert.Equal(0, p.GVFAZ.RowCount)
+                                  p.Close()
+                              End Sub)
+    End Sub
+
+    ' The ledger's check (ALKontole -> ALKontrole_Knjizenja): the posted order is balanced, so the page the program shows
+    ' (MyNotePad; without an editor, a message) has its table's header and no order.
+    <Fact>
+    Public Sub LedgerCheckFindsNoUnbalancedOrder()
+        SProknjizenomFakturom(Sub(f)
+                                  Dim poruke = JobsAlatiTests.TekstoviPoruka(Sub() KlikniMeni(f, f.rpALATI, f.ALKontrole_Knjizenja))
+                                  Assert.Equal(1, poruke.Count)
+                                  Assert.Contains("<th>RAZLIKA</th></tr></table>", poruke(0))
+                              End Sub)
+    End Sub
+
+    ' The price control (ALKontole -> ALKontole_Cijene -> ALKontrolaCijenaForm) lays out the prices the program keeps:
+    ' warehouse 1's two articles with their retail prices.
+    <Fact>
+    Public Sub PriceControlLaysOutTheWarehousesPrices()
+        JobsKnjizenjeTests.Sifre()
+        Assert.True(SacekajDok(Function() classCjenovnik.cacheSkladCijene IsNot Nothing AndAlso classCjenovnik.cacheSkladCijene.Rows.Count = 2))
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim c = JobsAlatiTests.Pokreni(Of ALKontrolaCijenaForm)(f, f.rpALATI, f.ALKontole_Cijene)
+            Assert.Equal({"1|A1|11.70", "1|A2|5.85"}, Redovi(c.PGC.DataSource, "SKC_SKLADISTE", "SKC_SIFRA", "SKC_CIJENASA"))
+            c.Close()
+        End Using
+    End Sub
+
+End Class
