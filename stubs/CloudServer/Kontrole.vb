@@ -14,11 +14,12 @@
 ' - FaktureNP_PopulateNalozi / _PopulateGrid: the posted invoices' orders and an order's invoices with their gross (Racun)
 '   and the payments kept for them (Uplate: FaktureNP_SnimiNP's RMZ_UPLATA, family FaktureNPUplate); without the "all"
 '   flags only the invoices (and their orders) whose payments differ from the bill.
+' - Mape_Pregled_Partnera (the CRM map's partners): the kept partners that have coordinates (P_LATITUDE, P_LONGITUDE).
 Partial Public Class Store
 
     Private Shared ReadOnly KontroleOperacije As String() = {"UprosjecenjeNC_PopulateNalozi", "UprosjecenjeNC_PopulateNalozi_Top", "UprosjecenjeNC_PopulateGrid",
         "ProvjereKnjizenja_RM_GK", "ProvjereKnjizenja_RM_GK2", "ProvjereKnjizenja_RM_GK3", "KontrolaGKRM_GK", "KontrolaGKRM_RM", "ProvjereKnjizenja",
-        "FakturePredracuni_PopulateFakture", "FakturePredracuni_PopulatePredracuni", "FaktureNP_PopulateNalozi", "FaktureNP_PopulateGrid", "FaktureNP_SnimiNP"}
+        "FakturePredracuni_PopulateFakture", "FakturePredracuni_PopulatePredracuni", "FaktureNP_PopulateNalozi", "FaktureNP_PopulateGrid", "FaktureNP_SnimiNP", "Mape_Pregled_Partnera"}
 
     ''' <summary>The answer of a control of the tools page, or Nothing for any other operation.</summary>
     Private Function Kontrole(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
@@ -132,6 +133,16 @@ Partial Public Class Store
                     Next
                     html.Append("</table></body></html>")
                     Return New Dictionary(Of String, Object) From {{"", html.ToString()}, {"sMessage", ""}}
+                Case "Mape_Pregled_Partnera"
+                    Dim t As New DataTable("Partneri")
+                    t.Columns.Add("Sifra") : t.Columns.Add("PartnerNaziv") : t.Columns.Add("PLat", GetType(Double)) : t.Columns.Add("PLon", GetType(Double)) : t.Columns.Add("Adresa") : t.Columns.Add("Centrala") : t.Columns.Add("Tel")
+                    Dim partneri = Kept(firma, "Partneri", False)
+                    If partneri IsNot Nothing AndAlso partneri.Tables.Count > 0 Then
+                        For Each p In partneri.Tables(0).Rows.Cast(Of DataRow)().Where(Function(r) Tekst(r, "P_LATITUDE") <> "" AndAlso Tekst(r, "P_LONGITUDE") <> "")
+                            t.Rows.Add(Tekst(p, "P_SIFRA"), Tekst(p, "P_NAZIV"), CDbl(p("P_LATITUDE")), CDbl(p("P_LONGITUDE")), Tekst(p, "P_ULICA"), Tekst(p, "P_CENTRALAKUPCA"), Tekst(p, "P_TEL"))
+                        Next
+                    End If
+                    Return New Dictionary(Of String, Object) From {{"", set1(t)}}
                 Case "FaktureNP_SnimiNP"
                     Dim uplate = Kept(firma, "FaktureNPUplate", True)
                     If uplate.Tables.Count = 0 Then uplate.Tables.Add("Uplate").Columns.Add("ZagID", GetType(Integer)) : uplate.Tables(0).Columns.Add("RMZ_UPLATA", GetType(Decimal))

@@ -141,4 +141,53 @@ Public Class JobsAlati3Tests
         End Using
     End Sub
 
+    ' The CRM map (ALCRMMenu -> ALCRMMapa -> CRMMapa): visits without a representative, a period over three months and a
+    ' movement over ten days are refused with their warnings; five days of the representative list no visit (the visits
+    ' come from the phone app; none is kept); the partners' layer shows the partner saved with coordinates (K2) alone.
+    <Fact>
+    Public Sub CrmMapWarnsOfAMissingRepresentativeAndLongPeriodsAndShowsThePartnersWithCoordinates()
+        JobsKnjizenjeTests.Sifre()
+        Dim p = classPartneri.cachePartneri.NewRow
+        p("P_SIFRA") = "K2" : p("P_NAZIV") = "Market d.o.o." : p("P_TIP") = 254 : p("P_Aktivno") = 1
+        p("P_LATITUDE") = 43.85D : p("P_LONGITUDE") = 18.41D : p("P_TEL") = "033 123 456" : p("P_ULICA") = "Titova 1"
+        Call New classPartneri().SnimiAsync(True, p)
+        Assert.True(SacekajDok(Function()
+                                   classPartneri.QueuePartneri(1)
+                                   Return classPartneri.cachePartneri.Rows.Find("K2") IsNot Nothing
+                               End Function))
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim m = JobsAlatiTests.Pokreni(Of CRMMapa)(f, f.rpALATI, f.ALCRMMapa)
+            Dim poruke = Function(dugme As Control) JobsAlatiTests.TekstoviPoruka(Sub() Klik(dugme))
+            Assert.Contains("Odaberite komercijalistu!", poruke(m.btnOsvjeziKomercijalistu).Single())
+            m.LookUpKomercijalisti.EditValue = "admin"
+            m.deOdDatuma.EditValue = Today.AddDays(-200) : m.deDodatuma.EditValue = Today
+            Assert.Contains("duži od 3 mjeseca", poruke(m.btnOsvjeziKomercijalistu).Single())
+            Assert.Contains("duži od 10 dana", poruke(m.btnKretanjeKoemrc).Single())
+            m.deOdDatuma.EditValue = Today.AddDays(-5)
+            Assert.Empty(poruke(m.btnOsvjeziKomercijalistu))
+            Assert.Equal(0, CType(m.GCPartneri.DataSource, DataTable).Rows.Count)
+            m.TogglePartneri.EditValue = True
+            Dim partneri = m.Mapa.Layers.OfType(Of DevExpress.XtraMap.VectorItemsLayer)().Select(Function(l) TryCast(l.Data, DevExpress.XtraMap.ListSourceDataAdapter)).
+                Where(Function(a) a IsNot Nothing AndAlso a.DataSource IsNot Nothing AndAlso a.DataSource.GetType().GetGenericArguments().FirstOrDefault()?.Name = "CRMPartneri").Single()
+            Assert.Equal({"K2|Market d.o.o.|033 123 456|Titova 1"}, CType(partneri.DataSource, IEnumerable).Cast(Of Object)().Select(Function(x) x.Partner & "|" & x.PartnerNaziv & "|" & x.Tel & "|" & x.Adresa).ToArray())
+            m.Close()
+        End Using
+    End Sub
+
+    ' The automatic invoices' overview (ALAutoFakture -> AutoFakturePregledForm), "repair the selected job" (the picture,
+    ' as the options' PopraviTekuciJob): the question is asked; with no job listed nothing is sent and nothing shown.
+    <Fact>
+    Public Sub RepairOfTheCurrentJobAsksFirstAndWithoutAJobDoesNothing()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim a = JobsAlatiTests.Pokreni(Of AutoFakturePregledForm)(f, f.rpALATI, f.ALAutoFakture)
+            Assert.Equal(0, a.GView.RowCount)
+            Dim odgovori = JobsAlatiTests.Odgovori(Sub() Klik(a.PictureEdit1))
+            Assert.Contains("popraviti selektirani Scheduler", odgovori.Single())
+            Assert.Equal(0, a.GView.RowCount)
+            a.Close()
+        End Using
+    End Sub
+
 End Class
