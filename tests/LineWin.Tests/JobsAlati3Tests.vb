@@ -190,4 +190,35 @@ Public Class JobsAlati3Tests
         End Using
     End Sub
 
+    ' The fiscal settings (btnPOMFiskalni -> FiskalnePostavkeForm) of this machine: an NSC printer saved without its
+    ' reply folder is saved with a warning; with both folders it is saved, and the reopened screen reads the printer and
+    ' its folders back (FiskalnePostavke.xml of the company, removed afterwards).
+    <Fact>
+    Public Sub FiscalSettingsSaveAPrinterWithItsFoldersAndWarnOfAMissingOne()
+        Dim postavke = (String.Format("{0}{1}\", gMyDocFolder, gFirmaGUID) & "FiskalnePostavke.xml").Replace("\", Path.DirectorySeparatorChar)
+        Directory.CreateDirectory(Path.GetDirectoryName(postavke))
+        Dim folder = Path.Combine(Path.GetTempPath(), "JobsAlati3NSC_" & Guid.NewGuid().ToString("N")) & Path.DirectorySeparatorChar
+        Directory.CreateDirectory(folder)
+        Try
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim s = JobsAlatiTests.Pokreni(Of FiskalnePostavkeForm)(f, f.rpALATI, f.btnPOMFiskalni)
+                s.rgPrinteri.EditValue = CShort(FiskalniPrinter.NSC)
+                s.txtOUT.Text = folder
+                s.txtIN.Text = ""
+                Assert.Equal(2, JobsAlatiTests.TekstoviPoruka(Sub() Klik(s.btnSnimi)).Count)
+                s.txtIN.Text = folder
+                Dim poruke = JobsAlatiTests.TekstoviPoruka(Sub() Klik(s.btnSnimi))
+                Assert.Contains("SNIMLJENO!", poruke.Single())
+                s.Close()
+                s = JobsAlatiTests.Pokreni(Of FiskalnePostavkeForm)(f, f.rpALATI, f.btnPOMFiskalni)
+                Assert.Equal(CShort(FiskalniPrinter.NSC), CShort(s.rgPrinteri.EditValue))
+                Assert.Equal({folder, folder}, {s.txtOUT.Text, s.txtIN.Text})
+                s.Close()
+            End Using
+        Finally
+            File.Delete(postavke)
+        End Try
+    End Sub
+
 End Class
