@@ -15,11 +15,14 @@
 '   and the payments kept for them (Uplate: FaktureNP_SnimiNP's RMZ_UPLATA, family FaktureNPUplate); without the "all"
 '   flags only the invoices (and their orders) whose payments differ from the bill.
 ' - Mape_Pregled_Partnera (the CRM map's partners): the kept partners that have coordinates (P_LATITUDE, P_LONGITUDE).
+' - The loyalty cards' points (CloudKlubPotrosaca): SnimiBodove keeps the rows sent (rowKontakt, family Bodovi, each with
+'   a new MAL_ID and its time), PregledBodovaJedneKartice gives a card's rows (with an empty PRODAVNICA the program fills),
+'   StanjeBodova a contact's sum of points.
 Partial Public Class Store
 
     Private Shared ReadOnly KontroleOperacije As String() = {"UprosjecenjeNC_PopulateNalozi", "UprosjecenjeNC_PopulateNalozi_Top", "UprosjecenjeNC_PopulateGrid",
         "ProvjereKnjizenja_RM_GK", "ProvjereKnjizenja_RM_GK2", "ProvjereKnjizenja_RM_GK3", "KontrolaGKRM_GK", "KontrolaGKRM_RM", "ProvjereKnjizenja",
-        "FakturePredracuni_PopulateFakture", "FakturePredracuni_PopulatePredracuni", "FaktureNP_PopulateNalozi", "FaktureNP_PopulateGrid", "FaktureNP_SnimiNP", "Mape_Pregled_Partnera"}
+        "FakturePredracuni_PopulateFakture", "FakturePredracuni_PopulatePredracuni", "FaktureNP_PopulateNalozi", "FaktureNP_PopulateGrid", "FaktureNP_SnimiNP", "Mape_Pregled_Partnera", "SnimiBodove", "PregledBodovaJedneKartice", "StanjeBodova"}
 
     ''' <summary>The answer of a control of the tools page, or Nothing for any other operation.</summary>
     Private Function Kontrole(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
@@ -133,6 +136,33 @@ Partial Public Class Store
                     Next
                     html.Append("</table></body></html>")
                     Return New Dictionary(Of String, Object) From {{"", html.ToString()}, {"sMessage", ""}}
+                Case "SnimiBodove", "PregledBodovaJedneKartice", "StanjeBodova"
+                    Dim bodovi = Kept(firma, "Bodovi", True)
+                    If bodovi.Tables.Count = 0 Then
+                        Dim b = bodovi.Tables.Add("Bodovi")
+                        b.Columns.Add("MAL_ID", GetType(Integer)) : b.Columns.Add("MAL_RMZ_ID", GetType(Integer)) : b.Columns.Add("MAL_KARTICA") : b.Columns.Add("MAL_POTROSACID", GetType(Integer))
+                        b.Columns.Add("MAL_DATUM_VRIJEME", GetType(Date)) : b.Columns.Add("MAL_BROJBODOVA", GetType(Decimal)) : b.Columns.Add("MAL_PRODAVNICA", GetType(Short))
+                        b.Columns.Add("MAL_NAPOMENA") : b.Columns.Add("MAL_VRSTATRANSAKCIJE", GetType(Short))
+                    End If
+                    Dim t = bodovi.Tables(0)
+                    If op.Name = "SnimiBodove" Then
+                        For Each r As DataRow In CType(v("rowKontakt"), DataTable).Rows
+                            Dim n = t.NewRow()
+                            For Each c As DataColumn In t.Columns
+                                If r.Table.Columns.Contains(c.ColumnName) Then n(c) = r(c.ColumnName)
+                            Next
+                            n("MAL_ID") = t.Rows.Count + 1 : n("MAL_DATUM_VRIJEME") = Date.Now
+                            t.Rows.Add(n)
+                        Next
+                        Return Odgovor(op, New Dictionary(Of String, Object) From {{"sOdgovor", ""}})
+                    End If
+                    If op.Name = "StanjeBodova" Then Return New Dictionary(Of String, Object) From {{"", t.Rows.Cast(Of DataRow)().Where(Function(r) Tekst(r, "MAL_POTROSACID") = Convert.ToString(v("KontaktID"))).Sum(Function(r) broj(r, "MAL_BROJBODOVA"))}}
+                    Dim kartica = t.Clone()
+                    kartica.Columns.Add("PRODAVNICA")
+                    For Each r In t.Rows.Cast(Of DataRow)().Where(Function(x) Tekst(x, "MAL_KARTICA") = Convert.ToString(v("BrojKartice")))
+                        kartica.ImportRow(r)
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", set1(kartica)}}
                 Case "Mape_Pregled_Partnera"
                     Dim t As New DataTable("Partneri")
                     t.Columns.Add("Sifra") : t.Columns.Add("PartnerNaziv") : t.Columns.Add("PLat", GetType(Double)) : t.Columns.Add("PLon", GetType(Double)) : t.Columns.Add("Adresa") : t.Columns.Add("Centrala") : t.Columns.Add("Tel")

@@ -13,7 +13,16 @@ Public Class JobsAlati3Tests
 
     Public Sub New()
         Prijavi()
-        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, JobsKnjizenjeTests.Podaci(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        ' The loyalty club's member (card 100001), whose save (MALKorisniciKartica) names no columns: the server's seed.
+        Dim folder = JobsKnjizenjeTests.Podaci()
+        Dim ds As New DataSet("Kontakte")
+        Dim t = ds.Tables.Add("Kontakti")
+        For Each k In {"KontaktID", "BrojKartice", "GrupaKartice", "Ime", "Prezime"}
+            t.Columns.Add(k)
+        Next
+        t.Rows.Add(1, "100001", 1, "Ana", "Anic")
+        ds.WriteXml(Path.Combine(folder, "Kontakte.xml"), XmlWriteMode.IgnoreSchema)
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, folder, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
         server.Start()
     End Sub
 
@@ -219,6 +228,35 @@ Public Class JobsAlati3Tests
         Finally
             File.Delete(postavke)
         End Try
+    End Sub
+
+    ' The loyalty cards (ALProgramVjernosti -> ALEvsazaCard -> MALPotrosackeKartice; Upis bodova -> MALUpisBodova): points
+    ' without a card are refused; 50 and then 20 points are written to card 100001 with their remarks; the card's
+    ' overview lists both.
+    <Fact>
+    Public Sub LoyaltyCardGetsTwoEntriesOfPointsAndWarnsOfAMissingCard()
+        JobsKnjizenjeTests.Sifre()
+        classKontakti.QueueKontakti()
+        Assert.True(SacekajDok(Function() classKontakti.cacheKontakti IsNot Nothing AndAlso classKontakti.cacheKontakti.Rows.Count = 1))
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim k = JobsAlatiTests.Pokreni(Of MALPotrosackeKartice)(f, f.rpALATI, f.ALEvsazaCard)
+            Klik(k.btnUpisBodova)
+            Dim u = JobsAlatiTests.Ucitaj(f.MdiChildren.OfType(Of MALUpisBodova)().Single())
+            Assert.Contains("Morate upisati karticu", JobsAlatiTests.TekstoviPoruka(Sub() Klik(u.btnUpis)).Single())
+            For Each upis In {({"50", "Nagrada"}), ({"20", "Rodjendan"})}
+                JobsAlatiTests.Unesi(u.txtNaKarticu, "100001")
+                u.txtNapomena.Text = upis(1)
+                u.ceBodovi.EditValue = CDec(upis(0))
+                Assert.Contains("Upis novih bodova", JobsAlatiTests.TekstoviPoruka(Sub() Klik(u.btnUpis)).Single())
+                Sacekaj(5)
+            Next
+            u.Close()
+            k.txtSifra.Text = "100001"
+            Klik(k.btnOsvjezi)
+            Assert.Equal({"100001|1|20.00|Rodjendan", "100001|1|50.00|Nagrada"}, Redovi(k.GControl.DataSource, "MAL_KARTICA", "MAL_POTROSACID", "MAL_BROJBODOVA", "MAL_NAPOMENA"))
+            k.Close()
+        End Using
     End Sub
 
 End Class
