@@ -17,12 +17,13 @@
 ' - Mape_Pregled_Partnera (the CRM map's partners): the kept partners that have coordinates (P_LATITUDE, P_LONGITUDE).
 ' - The loyalty cards' points (CloudKlubPotrosaca): SnimiBodove keeps the rows sent (rowKontakt, family Bodovi, each with
 '   a new MAL_ID and its time), PregledBodovaJedneKartice gives a card's rows (with an empty PRODAVNICA the program fills),
-'   StanjeBodova a contact's sum of points.
+'   StanjeBodova a contact's sum of points, PregledBodova a contact's rows. SnimiKontakt keeps a club member (rowKontakt) in
+'   the family DajKontakte reads (Kontakte): a new one under the next KontaktID (noviID), another replaces its row.
 Partial Public Class Store
 
     Private Shared ReadOnly KontroleOperacije As String() = {"UprosjecenjeNC_PopulateNalozi", "UprosjecenjeNC_PopulateNalozi_Top", "UprosjecenjeNC_PopulateGrid",
         "ProvjereKnjizenja_RM_GK", "ProvjereKnjizenja_RM_GK2", "ProvjereKnjizenja_RM_GK3", "KontrolaGKRM_GK", "KontrolaGKRM_RM", "ProvjereKnjizenja",
-        "FakturePredracuni_PopulateFakture", "FakturePredracuni_PopulatePredracuni", "FaktureNP_PopulateNalozi", "FaktureNP_PopulateGrid", "FaktureNP_SnimiNP", "Mape_Pregled_Partnera", "SnimiBodove", "PregledBodovaJedneKartice", "StanjeBodova"}
+        "FakturePredracuni_PopulateFakture", "FakturePredracuni_PopulatePredracuni", "FaktureNP_PopulateNalozi", "FaktureNP_PopulateGrid", "FaktureNP_SnimiNP", "Mape_Pregled_Partnera", "SnimiBodove", "PregledBodovaJedneKartice", "StanjeBodova", "PregledBodova", "SnimiKontakt"}
 
     ''' <summary>The answer of a control of the tools page, or Nothing for any other operation.</summary>
     Private Function Kontrole(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
@@ -136,7 +137,23 @@ Partial Public Class Store
                     Next
                     html.Append("</table></body></html>")
                     Return New Dictionary(Of String, Object) From {{"", html.ToString()}, {"sMessage", ""}}
-                Case "SnimiBodove", "PregledBodovaJedneKartice", "StanjeBodova"
+                Case "SnimiKontakt"
+                    Dim kontakti = Kept(firma, "Kontakte", True)
+                    If kontakti.Tables.Count = 0 Then kontakti.Tables.Add("Kontakti").Columns.Add("KontaktID")
+                    Dim t = kontakti.Tables(0)
+                    Dim novi = 0
+                    For Each r As DataRow In CType(v("rowKontakt"), DataTable).Rows
+                        Dim stari = If(CBool(v("isNew")), Nothing, t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Tekst(x, "KontaktID") = Tekst(r, "KontaktID")))
+                        novi = If(stari Is Nothing, t.Rows.Cast(Of DataRow)().Select(Function(x) CInt(Val(Tekst(x, "KontaktID")))).DefaultIfEmpty(0).Max() + 1, CInt(Val(Tekst(stari, "KontaktID"))))
+                        Dim n = If(stari, t.NewRow())
+                        For Each c As DataColumn In t.Columns
+                            If r.Table.Columns.Contains(c.ColumnName) Then n(c) = r(c.ColumnName)
+                        Next
+                        n("KontaktID") = novi
+                        If stari Is Nothing Then t.Rows.Add(n)
+                    Next
+                    Return Odgovor(op, New Dictionary(Of String, Object) From {{"noviID", novi}, {"sOdgovor", ""}})
+                Case "SnimiBodove", "PregledBodovaJedneKartice", "StanjeBodova", "PregledBodova"
                     Dim bodovi = Kept(firma, "Bodovi", True)
                     If bodovi.Tables.Count = 0 Then
                         Dim b = bodovi.Tables.Add("Bodovi")
@@ -159,7 +176,7 @@ Partial Public Class Store
                     If op.Name = "StanjeBodova" Then Return New Dictionary(Of String, Object) From {{"", t.Rows.Cast(Of DataRow)().Where(Function(r) Tekst(r, "MAL_POTROSACID") = Convert.ToString(v("KontaktID"))).Sum(Function(r) broj(r, "MAL_BROJBODOVA"))}}
                     Dim kartica = t.Clone()
                     kartica.Columns.Add("PRODAVNICA")
-                    For Each r In t.Rows.Cast(Of DataRow)().Where(Function(x) Tekst(x, "MAL_KARTICA") = Convert.ToString(v("BrojKartice")))
+                    For Each r In t.Rows.Cast(Of DataRow)().Where(Function(x) If(op.Name = "PregledBodova", Tekst(x, "MAL_POTROSACID") = Convert.ToString(v("KontaktID")), Tekst(x, "MAL_KARTICA") = Convert.ToString(v("BrojKartice"))))
                         kartica.ImportRow(r)
                     Next
                     Return New Dictionary(Of String, Object) From {{"", set1(kartica)}}

@@ -17,10 +17,10 @@ Public Class JobsAlati3Tests
         Dim folder = JobsKnjizenjeTests.Podaci()
         Dim ds As New DataSet("Kontakte")
         Dim t = ds.Tables.Add("Kontakti")
-        For Each k In {"KontaktID", "BrojKartice", "GrupaKartice", "Ime", "Prezime"}
+        For Each k In {"KontaktID", "BrojKartice", "GrupaKartice", "Ime", "Prezime", "Adresa", "GradID", "GRAD"}
             t.Columns.Add(k)
         Next
-        t.Rows.Add(1, "100001", 1, "Ana", "Anic")
+        t.Rows.Add(1, "100001", 1, "Ana", "Anic", "Titova 1", 0, "")
         ds.WriteXml(Path.Combine(folder, "Kontakte.xml"), XmlWriteMode.IgnoreSchema)
         server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, folder, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
         server.Start()
@@ -255,6 +255,33 @@ Public Class JobsAlati3Tests
             k.txtSifra.Text = "100001"
             Klik(k.btnOsvjezi)
             Assert.Equal({"100001|1|20.00|Rodjendan", "100001|1|50.00|Nagrada"}, Redovi(k.GControl.DataSource, "MAL_KARTICA", "MAL_POTROSACID", "MAL_BROJBODOVA", "MAL_NAPOMENA"))
+            k.Close()
+        End Using
+    End Sub
+
+    ' The loyalty club's members (ALProgramVjernosti -> ALEvsazaKorisnici -> MALKorisniciKartica): the seeded member is
+    ' listed; a new member (card 100002) is saved and listed after the reload; the first member's points are read (none).
+    <Fact>
+    Public Sub LoyaltyMembersSaveANewMemberAndShowAMembersPoints()
+        JobsKnjizenjeTests.Sifre()
+        Using f As New MainForm
+            Dim h = f.Handle
+            ' The list is read on a worker that hands it to the screen (Invoke): the screen's handle first.
+            Dim k = Otvori(Of MALKorisniciKartica)(f, f.rpALATI, f.ALEvsazaKorisnici)
+            Dim hk = k.Handle
+            JobsAlatiTests.Ucitaj(k)
+            Assert.True(SacekajDok(Function() k.GView.RowCount = 1))
+            Klik(k.btnNovi)
+            k.GView.SetFocusedRowCellValue("BrojKartice", "100002")
+            k.GView.SetFocusedRowCellValue("Ime", "Marko")
+            k.GView.SetFocusedRowCellValue("Prezime", "Maric")
+            k.GView.SetFocusedRowCellValue("Adresa", "Titova 2")
+            Assert.Empty(JobsAlatiTests.TekstoviPoruka(Sub() Klik(k.btnSnimi)))
+            Assert.True(SacekajDok(Function() Redovi(k.GControl.DataSource, "KontaktID", "BrojKartice", "Prezime").SequenceEqual({"1|100001|Anic", "2|100002|Maric"})))
+            k.GView.FocusedRowHandle = k.GView.LocateByValue(0, k.GView.Columns("BrojKartice"), "100001")
+            Klik(k.btnBodovi)
+            Assert.Equal("100001 - Anic Ana: " & FMDec(0, 2), k.lblBodovi.Text)
+            Assert.Equal(0, CType(k.GCBodovi.DataSource, DataTable).Rows.Count)
             k.Close()
         End Using
     End Sub
