@@ -7,4 +7,11 @@ Partial Public Class GKGodisnjiObrasciForm
         HelpPoziv(PoglavljeHelpa.GlavnaKnjiga_GodisnjiObrasci)
         e.Cancel = True
     End Sub
+
+    ''' <summary>Browse ("...") loads the template workbook into ExcelGO, as GKExcelInject's Browse does; Export reads ucitaoExcel, which nothing else sets.</summary>
+    Private Sub btnBrowse_Click(sender As Object, e As EventArgs) Handles btnBrowse.Click
+        ExcelGO.LoadDocument()
+        txtFajlExcel.Text = NullToPrazno(ExcelGO.Document.Options.Save.CurrentFileName)
+        ucitaoExcel = (txtFajlExcel.Text <> "")
+    End Sub
 End Class

@@ -347,6 +347,23 @@ Partial Public Class Store
                     Return New Dictionary(Of String, Object) From {{"", ds.Copy()}}
                 End SyncLock
 
+            ' The yearly forms' export (GKGodisnjiObrasciForm's Export): the three-digit accounts' (SINTETIKA; tables 0, 1)
+            ' and four-digit accounts' (ANALITIKA; TekGod4, PretGod4) debit and credit of the period (D, P) and of the year
+            ' before the period's (DP, PP), from the kept ledger lines.
+            Case "GK_GodisnjiObrasci_ExcelPriprema"
+                Dim odgovor As New DataSet("Obrasci")
+                Dim od = CDate(ulaz("DatumOd")).Date, doDat = CDate(ulaz("DatumDo")).Date
+                For Each ime In {"Sintetika", "Sintetika1", "TekGod4", "PretGod4"}
+                    Dim ranije = ime.EndsWith("1") OrElse ime.StartsWith("Pret"), cifara = If(ime.EndsWith("4"), 4, 3)
+                    Dim t = odgovor.Tables.Add(ime)
+                    t.Columns.Add(If(cifara = 3, "SINTETIKA", "ANALITIKA")) : t.Columns.Add(If(ranije, "DP", "D"), GetType(Decimal)) : t.Columns.Add(If(ranije, "PP", "P"), GetType(Decimal))
+                    Dim stavke = If(ranije, StavkePerioda(firma, New Date(od.Year - 1, 1, 1), New Date(od.Year - 1, 12, 31)), StavkePerioda(firma, od, doDat))
+                    For Each g In stavke.Where(Function(r) Convert.ToString(r("GKM_KONTO")).Length >= cifara).GroupBy(Function(r) Left(Convert.ToString(r("GKM_KONTO")), cifara)).OrderBy(Function(x) x.Key)
+                        t.Rows.Add(g.Key, g.Sum(Function(r) Iznos(r, "GKM_DUGUJE")), g.Sum(Function(r) Iznos(r, "GKM_POTRAZUJE")))
+                    Next
+                Next
+                Return New Dictionary(Of String, Object) From {{"", odgovor}}
+
             ' The crafts' check of the posted lines (ObrtiPregled): the kept ledger lines, and a line's description changed
             ' (the leading digit the books take the line's kind from).
             Case "Obrt_PopulateGrid"

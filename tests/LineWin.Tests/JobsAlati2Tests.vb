@@ -138,7 +138,7 @@ Public Class JobsAlati2Tests
     ''' Runs the call; the first modal window it opens (an input box, a save dialog) gets the text in its editable field and
     ''' its accepting button pressed as a person does; gives the number of such windows.
     ''' </summary>
-    Private Shared Function UpisiUProzor(ByVal tekst As String, ByVal poziv As Action) As Integer
+    Friend Shared Function UpisiUProzor(ByVal tekst As String, ByVal poziv As Action) As Integer
         Dim broj = 0
         Using t As New Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()

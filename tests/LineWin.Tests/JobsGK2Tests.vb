@@ -115,4 +115,44 @@ Public Class JobsGK2Tests
         End Using
     End Sub
 
+    ' The yearly forms' Export (btnGKGodisnjiObrasci): Browse ("...") loads the template through the file dialog, Export
+    ' writes the accounts' balances into its sheet "Import" (three-digit: row = account + 1, B the balance with last year's
+    ' added outside classes 5 and 6, C last year's; four-digit: row = account + 50, F/G). A workbook without that sheet is
+    ' warned of.
+    <Fact>
+    Public Sub GodisnjiObrasciExportFillsTheBrowsedTemplatesImportSheetWithTheAccountsBalances()
+        classDrzaveKantoniOpcine.QueueGradovi(1)
+        Dim god = CInt(G)
+        JobsGKUpitTests.Konta({"211", "Kupci", "152"}, {"611", "Prihodi", ""}, {"2110", "Kupci u zemlji", "152"}, {"6110", "Prihodi od prodaje", ""})
+        JobsGKUpitTests.Knjizi({"10", "1", G, "2", "1", "211", "P1", "Kupac Jedan", "80", "0"}, {"10", "1", G, "2", "1", "611", "", "", "0", "80"},
+                               {"10", "3", G, "3", "1", "2110", "P2", "Kupac Dva", "50", "0"}, {"10", "3", G, "3", "1", "6110", "", "", "0", "50"},
+                               {"10", "2", CStr(god - 1), "6", "1", "211", "P1", "Kupac Jedan", "20", "0"}, {"10", "2", CStr(god - 1), "6", "1", "611", "", "", "0", "20"})
+        Dim bez = IO.Path.Combine(IO.Path.GetTempPath(), "obrasci_" & Guid.NewGuid().ToString("N") & ".xlsx")
+        Dim sablon = IO.Path.Combine(IO.Path.GetTempPath(), "obrasci_" & Guid.NewGuid().ToString("N") & ".xlsx")
+        Using f As New MainForm
+            Dim o = JobsGKUpitTests.Prikazi(Of GKGodisnjiObrasciForm)(f, f.btnGKGodisnjiObrasci)
+            Try
+                o.ExcelGO.SaveDocument(bez)
+                o.ExcelGO.Document.Worksheets.Add("Import")
+                o.ExcelGO.SaveDocument(sablon)
+                o.dePeriodOd.EditValue = New Date(god, 1, 1) : o.dePeriodDo.EditValue = New Date(god, 12, 31)
+                Assert.Equal(1, JobsAlati2Tests.UpisiUProzor(bez, Sub() Klik(o.btnBrowse)))
+                Assert.Equal(bez, o.txtFajlExcel.Text)
+                Assert.Single(JobsGKUpitTests.PorukeOd(Sub() Klik(o.btnExport)))
+                Assert.Equal(1, JobsAlati2Tests.UpisiUProzor(sablon, Sub() Klik(o.btnBrowse)))
+                Assert.Empty(JobsGKUpitTests.PorukeOd(Sub() Klik(o.btnExport)))
+                Dim list = o.ExcelGO.Document.Worksheets("Import")
+                Dim celije = Function(adrese As String()) adrese.Select(Function(a) list.Cells(a).Value.ToString()).ToArray()
+                Assert.Equal({"211", "150", "20"}, celije({"A212", "B212", "C212"}))
+                Assert.Equal({"611", "-130", "-20"}, celije({"A612", "B612", "C612"}))
+                ' Four-digit accounts from row 50 (F the account, G its balance of the period).
+                Assert.Equal({"2110", "50", "6110", "-50"}, celije({"F2160", "G2160", "F6160", "G6160"}))
+            Finally
+                o.Close()
+                o.Dispose()
+                IO.File.Delete(bez) : IO.File.Delete(sablon)
+            End Try
+        End Using
+    End Sub
+
 End Class
