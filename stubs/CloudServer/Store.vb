@@ -158,6 +158,7 @@ Partial Public Class Store
         Dim avansne = AvansneFakture(op, firma, ulaz) : If avansne IsNot Nothing Then Return avansne
         ' The consolidated supplier order made from the customer orders and the supplier order's proposing wizards (Narudzbe.vb).
         Dim zbirne = ZbirneNarudzbe(op, firma, ulaz) : If zbirne IsNot Nothing Then Return zbirne
+        Dim izvjestaj2 = Izvjestaji2(op, firma, ulaz) : If izvjestaj2 IsNot Nothing Then Return izvjestaj2 ' The posted orders' lines and the articles' sales (Izvjestaji2.vb).
         ' The goods inquiries, worked out from the goods documents that Roba.vb keeps (Kartice.vb).
         Dim upit = RobniUpiti(op, firma, ulaz)
         If upit IsNot Nothing Then Return upit

@@ -226,7 +226,7 @@ Public Class JobsUpitiTests
     End Sub
 
     ''' <summary>Clicks Print, closes the preview it opened and gives its report's rows: the texts of each printed data row, left to right.</summary>
-    Private Shared Function Ispisano(ByVal dugme As Control) As List(Of String())
+    Friend Shared Function Ispisano(ByVal dugme As Control) As List(Of String())
         Dim prije = Application.OpenForms.Cast(Of Form)().ToList()
         Assert.Equal(0, ZatvoriPoruke(Sub() Klik(dugme)))
         Dim p = Application.OpenForms.Cast(Of Form)().Single(Function(x) Not prije.Contains(x))

@@ -1,0 +1,96 @@
+' Stand-in cloud server: more goods reports worked out from the goods documents kept in Roba.vb (family "Robno",
+' tblRMZag / tblRMSta): the lines of posted orders (Report_Nalozi: each line of the documents posted on the orders named
+' "VN|NALOG|DATNALOG,...", with its kind (VDNaziv: the kind's number, no list of kinds' names is kept), its article's name and group's name and its purchase and retail values in and out) and
+' the articles' sales (ProdajaArtiklaInfo: each line of the documents of the kind asked, 2x invoices, 3x pro-formas, of
+' the articles named by code, catalogue number, name or group, of the buyer or recipient named, posted, unposted or
+' all, with its warehouse, partner's name, document, quantity out and prices; the count of lines as the message) and
+' the discounts (Popust_PopulateGrid: each invoice line with a discount, percent or amount, in the warehouses of the kind
+' asked in the period, with its article's and buyer's names; the user's name IME stays empty: the users are the sign-in's, not kept here).
+Partial Public Class Store
+
+    ''' <summary>The answer of one of these reports, or Nothing for any other operation.</summary>
+    Private Function Izvjestaji2(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        If Not {"Report_Nalozi", "ProdajaArtiklaInfo", "Popust_PopulateGrid"}.Contains(op.Name) Then Return Nothing
+        SyncLock _lock
+            Dim artikli = Redovi(Kept(firma, "Artikli", False))
+            Dim grupe = Redovi(Kept(firma, "GrupeArtikala", False))
+            Dim partneri = Redovi(Kept(firma, "Partneri", False))
+            Dim robno = Kept(firma, "Robno", True)
+            Dim zaglavlja = RobnaTabela(robno, "tblRMZag").Rows.Cast(Of DataRow)().ToDictionary(Function(z) Convert.ToString(z("RMZ_ID")))
+            Dim stavke = RobnaTabela(robno, "tblRMSta").Rows.Cast(Of DataRow)().Where(Function(s) zaglavlja.ContainsKey(Convert.ToString(s("RMZ_ID")))).ToList()
+            Dim zag = Function(s As DataRow) zaglavlja(Convert.ToString(s("RMZ_ID")))
+            Dim polje = Function(r As DataRow, k As String) If(r IsNot Nothing AndAlso r.Table.Columns.Contains(k), r(k), DBNull.Value)
+            Dim broj = Function(r As DataRow, k As String) If(IsDBNull(polje(r, k)) OrElse Convert.ToString(polje(r, k)) = "", CObj(DBNull.Value), CObj(Convert.ToDecimal(polje(r, k), Globalization.CultureInfo.InvariantCulture)))
+            Dim artikal = Function(s As DataRow) artikli.FirstOrDefault(Function(a) Convert.ToString(a("ART_SIFRA")) = Convert.ToString(s("RMS_SIFRA")))
+            Dim naziv = Function(sifra As Object) Tekst(partneri.FirstOrDefault(Function(p) Convert.ToString(p("P_SIFRA")) = Convert.ToString(sifra)), "P_NAZIV")
+            Dim t As New DataTable("RobnoTablica")
+            If op.Name = "Report_Nalozi" Then
+                ' Each order as the screen names it: kind|number|date (the date as the program writes it).
+                Dim nalozi = Convert.ToString(ulaz("NizNaloga")).Split(","c).Select(Function(n) n.Split("|"c)).Where(Function(n) n.Length = 3).ToList()
+                Dim naNalogu = Function(z As DataRow) Not IsDBNull(polje(z, "RMZ_DATNALOG")) AndAlso nalozi.Any(Function(n) n(0) = Tekst(z, "RMZ_VN") AndAlso n(1) = Tekst(z, "RMZ_NALOG") AndAlso
+                                                                                                           Date.Parse(n(2)).Date = CDate(z("RMZ_DATNALOG")).Date)
+                For Each k In {"RMZ_SKLADISTE", "VDNaziv", "RMZ_DOK", "RMZ_DATDOK", "RMS_SIFRA", "ART_NAZIV", "AGP_NAZIV", "RMS_ULAZNV", "RMS_ULAZMPV", "RMS_IZLAZNV", "RMS_IZLAZMPV"}
+                    t.Columns.Add(k, If(k = "RMZ_DATDOK", GetType(Date), If(k.StartsWith("RMS_") AndAlso k <> "RMS_SIFRA", GetType(Decimal), GetType(String))))
+                Next
+                For Each s In stavke.Where(Function(x) naNalogu(zag(x)))
+                    Dim z = zag(s), a = artikal(s)
+                    Dim grupa = grupe.FirstOrDefault(Function(g) Convert.ToString(g("AGP_ID")) = Tekst(a, "ART_GRUPA"))
+                    t.Rows.Add(Tekst(z, "RMZ_SKLADISTE"), Tekst(z, "RMZ_VD"), Tekst(z, "RMZ_DOK"), polje(z, "RMZ_DATDOK"), s("RMS_SIFRA"), Tekst(a, "ART_NAZIV"), Tekst(grupa, "AGP_NAZIV"),
+                               broj(s, "RMS_ULAZNV"), broj(s, "RMS_ULAZMPV"), broj(s, "RMS_IZLAZNV"), broj(s, "RMS_IZLAZMPV"))
+                Next
+                Dim ds As New DataSet("Izvjestaji1")
+                ds.Tables.Add(t)
+                Return New Dictionary(Of String, Object) From {{"", ds}, {"sMessage", ""}}
+            End If
+            If op.Name = "Popust_PopulateGrid" Then
+                ' The invoices' (kinds 2x) lines with a discount (percent or amount) in the warehouses of the kind (VS) in the period.
+                Dim od = CDate(ulaz("OdDat")).Date, doDat = CDate(ulaz("DoDat")).Date
+                Dim popust = Function(s As DataRow) As Boolean
+                                 Dim z = zag(s)
+                                 If IsDBNull(polje(z, "RMZ_VD")) OrElse CInt(z("RMZ_VD")) \ 10 <> 2 OrElse IsDBNull(polje(z, "RMZ_DATDOK")) Then Return False
+                                 If CDate(z("RMZ_DATDOK")).Date < od OrElse CDate(z("RMZ_DATDOK")).Date > doDat Then Return False
+                                 If VrstaSkladista(firma, CInt(z("RMZ_SKLADISTE"))) <> CInt(ulaz("VS")) Then Return False
+                                 Return Not (IsDBNull(broj(s, "RMS_POPUSTPOS")) OrElse CDec(broj(s, "RMS_POPUSTPOS")) = 0) OrElse Not (IsDBNull(broj(s, "RMS_POPUSTV")) OrElse CDec(broj(s, "RMS_POPUSTV")) = 0)
+                             End Function
+                For Each k In {"RMZ_SKLADISTE", "RMZ_DOK", "RMZ_DATDOK", "RMS_SIFRA", "ART_NAZIV", "RMS_IZLAZ", "RMS_IZLAZMPV", "RMS_POPUSTV", "RMS_POPUSTPOS", "RMS_POPUSTRACUNICA", "RMS_POPUSTOPIS", "IME", "RMS_DATUM_VRIJEME", "P_NAZIV"}
+                    t.Columns.Add(k, If(k = "RMZ_DATDOK", GetType(Date), If({"RMS_IZLAZ", "RMS_IZLAZMPV", "RMS_POPUSTV", "RMS_POPUSTPOS"}.Contains(k), GetType(Decimal), GetType(String))))
+                Next
+                For Each s In stavke.Where(popust)
+                    Dim z = zag(s)
+                    t.Rows.Add(Tekst(z, "RMZ_SKLADISTE"), Tekst(z, "RMZ_DOK"), polje(z, "RMZ_DATDOK"), s("RMS_SIFRA"), Tekst(artikal(s), "ART_NAZIV"), broj(s, "RMS_IZLAZ"), broj(s, "RMS_IZLAZMPV"),
+                               broj(s, "RMS_POPUSTV"), broj(s, "RMS_POPUSTPOS"), Tekst(s, "RMS_POPUSTRACUNICA"), Tekst(s, "RMS_POPUSTOPIS"), "",
+                               Tekst(s, "RMS_DATUM_VRIJEME"), naziv(Tekst(z, "RMZ_PARTNER")))
+                Next
+                Dim popusti As New DataSet("Grid")
+                popusti.Tables.Add(t)
+                Return New Dictionary(Of String, Object) From {{"", popusti}, {"sMessage", ""}}
+            End If
+            ' ProdajaArtiklaInfo: an empty field names every article (partner); group "0" every group.
+            Dim uslov = Function(k As String) Convert.ToString(ulaz(k)).Trim()
+            Dim status = CInt(ulaz("StatusKnjizeno"))
+            Dim odabrana = Function(s As DataRow) As Boolean
+                               Dim z = zag(s), a = artikal(s)
+                               If IsDBNull(polje(z, "RMZ_VD")) OrElse CInt(z("RMZ_VD")) \ 10 <> CInt(ulaz("VrstaDok")) Then Return False
+                               Dim knjizeno = Not IsDBNull(polje(z, "RMZ_KNJIZENO")) AndAlso CBool(z("RMZ_KNJIZENO"))
+                               If status <> 2 AndAlso knjizeno <> (status = 1) Then Return False
+                               If uslov("Sifra") <> "" AndAlso Not String.Equals(Convert.ToString(s("RMS_SIFRA")), uslov("Sifra"), StringComparison.OrdinalIgnoreCase) Then Return False
+                               If uslov("KataloskiBr") <> "" AndAlso Not String.Equals(Tekst(a, "ART_KATBR"), uslov("KataloskiBr"), StringComparison.OrdinalIgnoreCase) Then Return False
+                               If uslov("NazivArtikla") <> "" AndAlso Tekst(a, "ART_NAZIV").IndexOf(uslov("NazivArtikla"), StringComparison.OrdinalIgnoreCase) < 0 Then Return False
+                               If uslov("Grupe") <> "" AndAlso uslov("Grupe") <> "0" AndAlso Tekst(a, "ART_GRUPA") <> uslov("Grupe") Then Return False
+                               Return uslov("Kupac_Primalac") = "" OrElse Tekst(z, If(CBool(ulaz("JeZbirno_JeKupac")), "RMZ_PARTNER", "RMZ_PRIMALAC")) = uslov("Kupac_Primalac")
+                           End Function
+            For Each k In {"SKLADISTE", "ART_SIFRA", "ART_NAZIV", "ART_KATBR", "KUPAC", "RMZ_DOK", "RMZ_DATDOK", "RMS_IZLAZ", "RMS_VPC", "RMS_MPC", "RMS_POPUSTPOS", "RMZ_POS_SIFRAOSIGURANJA", "RMS_ROK", "RMZ_BF", "RMZ_OBRJED", "RMZ_VOZAC", "RMS_GARANCIJA", "ART_RANG"}
+                t.Columns.Add(k, If(k = "RMZ_DATDOK", GetType(Date), If({"RMS_IZLAZ", "RMS_VPC", "RMS_MPC", "RMS_POPUSTPOS"}.Contains(k), GetType(Decimal), GetType(String))))
+            Next
+            For Each s In stavke.Where(odabrana)
+                Dim z = zag(s), a = artikal(s)
+                Dim partner = Tekst(z, If(CBool(ulaz("JeZbirno_JeKupac")), "RMZ_PARTNER", "RMZ_PRIMALAC"))
+                t.Rows.Add(Tekst(z, "RMZ_SKLADISTE"), s("RMS_SIFRA"), Tekst(a, "ART_NAZIV"), Tekst(a, "ART_KATBR"), naziv(partner), Tekst(z, "RMZ_DOK"), polje(z, "RMZ_DATDOK"),
+                           broj(s, "RMS_IZLAZ"), broj(s, "RMS_VPC"), broj(s, "RMS_MPC"), broj(s, "RMS_POPUSTPOS"), Tekst(z, "RMZ_POS_SIFRAOSIGURANJA"), Tekst(s, "RMS_ROK"),
+                           Tekst(z, "RMZ_BF"), Tekst(z, "RMZ_OBRJED"), Tekst(z, "RMZ_VOZAC"), Tekst(s, "RMS_GARANCIJA"), Tekst(a, "ART_RANG"))
+            Next
+            Return Odgovor(op, New Dictionary(Of String, Object) From {{"XDT", t}, {"sOdgovor", CStr(t.Rows.Count)}})
+        End SyncLock
+    End Function
+
+End Class

@@ -1,0 +1,148 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports LineWin
+
+' More goods reports of the VP, MP and PRO pages as the program runs them: a wholesale invoice is saved and posted
+' through its own screens (JobsKnjizenjeTests' seed and helpers), the stand-in cloud server (stubs/CloudServer,
+' in-process on 127.0.0.1) keeps it and works the report out of it (Knjizenje.vb, Izvjestaji2.vb); the report's screen
+' is opened from the ribbon, once given a mistake its code checks, and its grid or its printed rows are read. The
+' licence flag GL_PRO is set by the tests and put back.
+Public Class JobsIzvjestaji2Tests
+    Implements IDisposable
+
+    Private ReadOnly server As CloudServer.Server
+    Private ReadOnly staroPRO As Integer
+
+    Public Sub New()
+        Prijavi()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, JobsKnjizenjeTests.Podaci(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+        staroPRO = GL_PRO
+        GL_PRO = 1
+        JobsKnjizenjeTests.Sifre()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        server.Stop()
+        GL_PRO = staroPRO
+    End Sub
+
+    ' The posting orders of the VP page: the invoice of K1 (A1 2 x 10, A2 3 x 5) posted on order 10-2 gives the kind 10
+    ' and its order 2 of today; printing with no order chosen warns; with the order chosen the print lists the
+    ' invoice's two lines with their purchase and retail values out.
+    <Fact>
+    Public Sub PostingOrdersListThePostedInvoiceAndPrintItsLines()
+        Using f As New MainForm
+            Dim h = f.Handle
+            JobsKnjizenjeTests.ProknjizenaVPFaktura(f)
+            Dim n = JobsKnjizenjeTests.Pokreni(Of RMUpitnaNaloziForm)(f, f.rpVP, f.btnVPNaloziKnjizenja)
+            Assert.True(SacekajDok(Function() n.GView.RowCount = 1 AndAlso n.gViewNalozi.RowCount = 1))
+            Assert.Equal("10", CStr(n.GView.GetRowCellValue(0, n.colGKM_VN)))
+            Assert.Equal("2", CStr(n.gViewNalozi.GetRowCellValue(0, n.colNALOG2)))
+            Assert.Equal(Today, CDate(n.gViewNalozi.GetRowCellValue(0, n.colDATNALOG2)).Date)
+            n.gViewNalozi.ClearSelection()
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(n.btnPrintaj)))
+            n.gViewNalozi.SelectRow(0)
+            Dim redovi = JobsUpitiTests.Ispisano(n.btnPrintaj)
+            ' Each line: warehouse, kind (21), document, code, name, value in at purchase and retail price, out at purchase (2 x 8, 3 x 4) and retail price (with 17 % tax); the group's name heads them.
+            Dim iznos = Function(x As Decimal) FormatNumber(x, 2)
+            Assert.Equal({"1|21|000001|A1|Mlijeko|" & iznos(0) & "|" & iznos(0) & "|" & iznos(16) & "|" & iznos(23.4D), "1|21|000001|A2|Hljeb|" & iznos(0) & "|" & iznos(0) & "|" & iznos(12) & "|" & iznos(17.55D)},
+                         redovi.Where(Function(r) r.Length > 10 AndAlso {"A1", "A2"}.Contains(r(5))).Select(Function(r) String.Join("|", {r(1), r(2), r(3)}.Concat(r.Skip(5).Take(6)))).ToArray())
+            Assert.Contains(redovi, Function(r) r.Contains("Usluge"))
+            ZatvoriPoruke(Sub() n.Close())
+        End Using
+    End Sub
+
+    ' The articles' sales of the VP page: an unknown buyer's code opens the partners' list, whose closing clears it;
+    ' A1's posted invoice lines are the invoice to K1 (2 at 10); with no article named and the buyer K1 both lines come
+    ' back; the unposted invoices have none.
+    <Fact>
+    Public Sub ArticleSalesListTheInvoicedLinesOfTheArticleAndBuyer()
+        Using f As New MainForm
+            Dim h = f.Handle
+            JobsKnjizenjeTests.ProknjizenaVPFaktura(f)
+            Dim p = JobsKnjizenjeTests.Pokreni(Of RMProdajaArtiklaForm)(f, f.rpVP, f.btnVPProdajaArtikla)
+            Dim hp = p.Handle
+            p.txtPartner.Text = "X9"
+            Assert.Equal(1, ZatvoriPoruke(Sub() JobsKnjizenjeTests.Unesi(p.txtPartner, "X9")))
+            Assert.Equal("", p.txtPartner.Text)
+            Dim osvjezi = Function() As String()
+                              p.GControl.DataSource = Nothing
+                              Klik(p.btnOsvjezi)
+                              Assert.True(SacekajDok(Function() p.GControl.DataSource IsNot Nothing))
+                              Return Enumerable.Range(0, p.GView.RowCount).Select(Function(i) String.Join("|", p.GView.GetRowCellValue(i, "ART_SIFRA"), p.GView.GetRowCellValue(i, "KUPAC"),
+                                                                                                            CDec(p.GView.GetRowCellValue(i, "RMS_IZLAZ")).ToString("0.##"), CDec(p.GView.GetRowCellValue(i, "RMS_VPC")).ToString("0.##"))).ToArray()
+                          End Function
+            p.txtSifra.Text = "A1"
+            Assert.Equal({"A1|Kupac d.o.o.|2|10"}, osvjezi())
+            Assert.Equal("1", p.lblCount.Text)
+            p.txtSifra.Text = ""
+            JobsKnjizenjeTests.Unesi(p.txtPartner, "K1")
+            Assert.Equal({"A1|Kupac d.o.o.|2|10", "A2|Kupac d.o.o.|3|5"}, osvjezi().OrderBy(Function(x) x).ToArray())
+            p.rgKnjizeno.EditValue = 0S
+            Assert.Empty(osvjezi())
+            ZatvoriPoruke(Sub() p.Close())
+        End Using
+    End Sub
+
+    ' A wholesale invoice of K1 saved on the VP page (not posted): A1 2 x 10 with a 10 % discount, A2 3 x 5 without.
+    Private Shared Sub FakturaSPopustom(ByVal f As MainForm)
+        Dim fak = JobsKnjizenjeTests.Fakture(f)
+        Klik(fak.btnNovoZaglavlje)
+        JobsKnjizenjeTests.Odgovori(Sub()
+                                        JobsKnjizenjeTests.Unesi(fak.txtKupac, "K1")
+                                        JobsKnjizenjeTests.Unesi(fak.txtKontoPar, "2110")
+                                        JobsKnjizenjeTests.Unesi(fak.txtObrJed, "1")
+                                        Klik(fak.btnSnimiZag)
+                                    End Sub)
+        Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID)) > 0))
+        Klik(fak.btnNovaStavka)
+        For Each s In {({"A1", 2D, 10D, 10D}), ({"A2", 3D, 5D, 0D})}
+            JobsKnjizenjeTests.Odgovori(Sub()
+                                            JobsKnjizenjeTests.Unesi(fak.txtSifra, CStr(s(0)))
+                                            Assert.True(SacekajDok(Function() IsNumeric(fak.lblSkladRaspolozivo.Text)))
+                                            fak.ceKolicina.EditValue = s(1)
+                                            JobsKnjizenjeTests.Unesi(fak.ceKolicina, CStr(s(1)))
+                                            fak.ceVPC.EditValue = s(2)
+                                            JobsKnjizenjeTests.Unesi(fak.ceVPC, CStr(s(2)))
+                                            fak.cePopustPos.EditValue = s(3)
+                                            JobsKnjizenjeTests.NapustiPolje(fak.cePopustPos)
+                                        End Sub)
+            JobsKnjizenjeTests.Odgovori(Sub() Klik(fak.btnSnimiSta))
+        Next
+        Assert.True(SacekajDok(Function() fak.GVSta.RowCount = 2 AndAlso Enumerable.Range(0, 2).All(Function(i) CInt(fak.GVSta.GetRowCellValue(i, fak.colRMS_ID)) > 0)))
+        Klik(fak.btnOtkaziSta)
+        Sacekaj(10)
+        ZatvoriPoruke(Sub() fak.Close())
+    End Sub
+
+    ' The discounts of the VP page: for last year (before the invoice) none; for this year the invoice's discounted line
+    ' (A1, 10 %, to K1), not A2's undiscounted one; the MP page's item (no retail invoice) none.
+    <Fact>
+    Public Sub DiscountsListTheDiscountedInvoiceLinesOfThePagesWarehouses()
+        Using f As New MainForm
+            Dim h = f.Handle
+            FakturaSPopustom(f)
+            Dim p = JobsKnjizenjeTests.Pokreni(Of PopustiForm)(f, f.rpVP, f.btnVPPopusti)
+            Dim redovi = Function() As String()
+                             p.GControl.DataSource = Nothing
+                             Assert.Equal(0, ZatvoriPoruke(Sub() Klik(p.btnOsvjezi)))
+                             Return Enumerable.Range(0, p.GView.RowCount).Select(Function(i) String.Join("|", p.GView.GetRowCellValue(i, "RMS_SIFRA"), CDec(p.GView.GetRowCellValue(i, "RMS_POPUSTPOS")).ToString("0.##"),
+                                                                                                           p.GView.GetRowCellValue(i, "P_NAZIV"))).ToArray()
+                         End Function
+            p.deOdDatuma.EditValue = New Date(Today.Year - 1, 1, 1)
+            p.deDodatuma.EditValue = New Date(Today.Year - 1, 12, 31)
+            Assert.Empty(redovi())
+            p.deOdDatuma.EditValue = New Date(Today.Year, 1, 1)
+            p.deDodatuma.EditValue = Today
+            Assert.Equal({"A1|10|Kupac d.o.o."}, redovi())
+            ZatvoriPoruke(Sub() p.Close())
+            Dim m = JobsKnjizenjeTests.Pokreni(Of PopustiForm)(f, f.rpMP, f.btnMPPopusti)
+            m.deOdDatuma.EditValue = New Date(Today.Year, 1, 1)
+            Klik(m.btnOsvjezi)
+            Assert.Equal(0, m.GView.RowCount)
+            ZatvoriPoruke(Sub() m.Close())
+        End Using
+    End Sub
+
+End Class
