@@ -5,12 +5,16 @@
 ' the articles named by code, catalogue number, name or group, of the buyer or recipient named, posted, unposted or
 ' all, with its warehouse, partner's name, document, quantity out and prices; the count of lines as the message) and
 ' the discounts (Popust_PopulateGrid: each invoice line with a discount, percent or amount, in the warehouses of the kind
-' asked in the period, with its article's and buyer's names; the user's name IME stays empty: the users are the sign-in's, not kept here).
+' asked in the period, with its article's and buyer's names; the user's name IME stays empty: the users are the sign-in's, not kept here);
+' the article info (ArtikalInfo_Datumi: per article named and warehouse, or summed, the stock before the period and up to
+' its end, out and invoiced in it, in and out today, the price list's prices; no reservations are kept, REZERVACIJA and
+' the discounted prices stay empty), an article's purchases (ArtikalInfoNabavka: its calculations' lines) and its months
+' (ArtikalInfo_ProdajaNabavkaMjeseci_Selrenia: invoiced out and calculated in per month of the day's year and the one before).
 Partial Public Class Store
 
     ''' <summary>The answer of one of these reports, or Nothing for any other operation.</summary>
     Private Function Izvjestaji2(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
-        If Not {"Report_Nalozi", "ProdajaArtiklaInfo", "Popust_PopulateGrid"}.Contains(op.Name) Then Return Nothing
+        If Not {"Report_Nalozi", "ProdajaArtiklaInfo", "Popust_PopulateGrid", "ArtikalInfo_Datumi", "ArtikalInfoNabavka", "ArtikalInfo_ProdajaNabavkaMjeseci_Selrenia"}.Contains(op.Name) Then Return Nothing
         SyncLock _lock
             Dim artikli = Redovi(Kept(firma, "Artikli", False))
             Dim grupe = Redovi(Kept(firma, "GrupeArtikala", False))
@@ -42,6 +46,68 @@ Partial Public Class Store
                 ds.Tables.Add(t)
                 Return New Dictionary(Of String, Object) From {{"", ds}, {"sMessage", ""}}
             End If
+            Dim uslov = Function(k As String) If(ulaz.ContainsKey(k), Convert.ToString(ulaz(k)).Trim(), "")
+            Dim vd = Function(s As DataRow) If(IsDBNull(polje(zag(s), "RMZ_VD")), 0, CInt(zag(s)("RMZ_VD")) \ 10)
+            Dim kolicina = Function(s As DataRow, k As String) If(IsDBNull(broj(s, k)), 0D, CDec(broj(s, k)))
+            Dim dan = Function(s As DataRow) If(IsDBNull(polje(zag(s), "RMZ_DATDOK")), Date.MinValue, CDate(zag(s)("RMZ_DATDOK")).Date)
+            ' The lines that move stock: all but the pro-formas (3x) and the orders (1x).
+            Dim robna = stavke.Where(Function(s) Not {1, 3}.Contains(vd(s))).ToList()
+            If op.Name = "ArtikalInfoNabavka" Then
+                ' The article's purchases: its calculations' (6x) lines, newest first.
+                For Each k In {"RMZ_SKLADISTE", "RMZ_DOK", "RMZ_DATDOK", "RMZ_PARTNER", "RMZ_DOKPRATECI", "RMS_ULAZ", "RMS_FC", "RMS_POPUSTPOS", "RMS_NC", "RMS_ULAZNV"}
+                    t.Columns.Add(k, If(k = "RMZ_DATDOK", GetType(Date), If(k.StartsWith("RMS_"), GetType(Decimal), GetType(String))))
+                Next
+                For Each s In stavke.Where(Function(x) vd(x) = 6 AndAlso Convert.ToString(x("RMS_SIFRA")) = Convert.ToString(ulaz("xNiz"))).OrderByDescending(dan)
+                    Dim z = zag(s)
+                    t.Rows.Add(Tekst(z, "RMZ_SKLADISTE"), Tekst(z, "RMZ_DOK"), polje(z, "RMZ_DATDOK"), Tekst(z, "RMZ_PARTNER"), Tekst(z, "RMZ_DOKPRATECI"), broj(s, "RMS_ULAZ"), broj(s, "RMS_FC"), broj(s, "RMS_POPUSTPOS"), broj(s, "RMS_NC"), broj(s, "RMS_ULAZNV"))
+                Next
+                Return Odgovor(op, New Dictionary(Of String, Object) From {{"XDT", t}, {"sOdgovor", ""}})
+            End If
+            If op.Name = "ArtikalInfo_ProdajaNabavkaMjeseci_Selrenia" Then
+                ' The article's sales (invoices, 2x: IZLAZ) and purchases (calculations, 6x: ULAZ) per month (KLJUC yyyyMM) of the day's year and the one before.
+                Dim mjesecno As New DataSet("ProdajaNabavka")
+                For Each par In {Tuple.Create("Prodaja", "IZLAZ", 2), Tuple.Create("Nabava", "ULAZ", 6)}
+                    Dim m = mjesecno.Tables.Add(par.Item1)
+                    m.Columns.Add("RMS_SIFRA") : m.Columns.Add("KLJUC", GetType(Integer)) : m.Columns.Add(par.Item2, GetType(Decimal))
+                    Dim godina = CDate(ulaz("naDan")).Year
+                    For Each g In stavke.Where(Function(x) vd(x) = par.Item3 AndAlso Convert.ToString(x("RMS_SIFRA")) = Convert.ToString(ulaz("zaSifru")) AndAlso dan(x).Year >= godina - 1 AndAlso dan(x).Year <= godina).
+                                        GroupBy(Function(x) dan(x).Year * 100 + dan(x).Month)
+                        m.Rows.Add(ulaz("zaSifru"), g.Key, g.Sum(Function(x) kolicina(x, "RMS_" & par.Item2)))
+                    Next
+                Next
+                Return New Dictionary(Of String, Object) From {{"", mjesecno}}
+            End If
+            If op.Name = "ArtikalInfo_Datumi" Then
+                ' Each article named (code, catalogue number, name, group, substitute, producer, brand; empty: any) with kept lines,
+                ' per warehouse (summed over them, no warehouse, when JeZbirno_JeKupac): the stock before the period (POC), up to its
+                ' end (STANJE, also RASPOLOZIVO: no reservations are kept), out in it (IZLAZ), invoiced in it (PRODAJA), in and out
+                ' today (DNEVNIULAZ, DNEVNIIZLAZ) and the warehouse's price list's purchase, selling and retail prices (NC, VPC, MPC).
+                Dim od = CDate(ulaz("OdDat")).Date, doDat = CDate(ulaz("DoDat")).Date, zbirno = CBool(ulaz("JeZbirno_JeKupac"))
+                Dim cijene = Redovi(Kept(firma, "SkladCijene_Stream", False))
+                Dim jeste = Function(a As DataRow, k As String, u As String) {"", "0", "%"}.Contains(uslov(u)) OrElse String.Equals(Tekst(a, k), uslov(u), StringComparison.OrdinalIgnoreCase)
+                Dim odabrani = artikli.Where(Function(a) jeste(a, "ART_SIFRA", "Sifra") AndAlso jeste(a, "ART_KATBR", "KataloskiBr") AndAlso jeste(a, "ART_ZAMJENSKI", "ZamjenskaGrupa") AndAlso
+                                                         jeste(a, "ART_PROIZVID", "Proizvodjac") AndAlso jeste(a, "ART_BREND", "Brend") AndAlso (uslov("Grupe") = "" OrElse uslov("Grupe") = "0" OrElse Tekst(a, "ART_GRUPA") = uslov("Grupe")) AndAlso
+                                                         (uslov("NazivArtikla") = "" OrElse Tekst(a, "ART_NAZIV").IndexOf(uslov("NazivArtikla"), StringComparison.OrdinalIgnoreCase) >= 0)).ToList()
+                For Each k In {"SKLADISTE", "ART_SIFRA", "ART_KATBR", "ART_NAZIV", "RASPOLOZIVO", "POC", "STANJE", "IZLAZ", "PRODAJA", "DNEVNIULAZ", "REZERVACIJA", "DNEVNIIZLAZ", "NC", "VPC", "VPCNeto", "POPUSTPOS", "MPC", "MPCNeto", "ART_NAZIV2", "ART_ZAMJENSKI", "ART_JM", "ART_VRSTA", "ART_GRUPA", "ART_PROIZVID", "SKC_OPIS"}
+                    t.Columns.Add(k, If({"RASPOLOZIVO", "POC", "STANJE", "IZLAZ", "PRODAJA", "DNEVNIULAZ", "REZERVACIJA", "DNEVNIIZLAZ", "NC", "VPC", "VPCNeto", "POPUSTPOS", "MPC", "MPCNeto"}.Contains(k), GetType(Decimal), GetType(String)))
+                Next
+                For Each a In odabrani
+                    Dim sifra = Tekst(a, "ART_SIFRA")
+                    For Each g In robna.Where(Function(x) Convert.ToString(x("RMS_SIFRA")) = sifra).GroupBy(Function(x) If(zbirno, "", Tekst(zag(x), "RMZ_SKLADISTE")))
+                        Dim stanje = Function(uslovDana As Func(Of Date, Boolean)) g.Where(Function(x) uslovDana(dan(x))).Sum(Function(x) kolicina(x, "RMS_ULAZ") - kolicina(x, "RMS_IZLAZ"))
+                        Dim doKraja = stanje(Function(d) d <= doDat)
+                        Dim cijena = cijene.FirstOrDefault(Function(c) Tekst(c, "SKC_SKLADISTE") = g.Key AndAlso Tekst(c, "SKC_SIFRA") = sifra)
+                        Dim cj = Function(k As String) If(cijena Is Nothing, CObj(DBNull.Value), broj(cijena, k))
+                        t.Rows.Add(g.Key, sifra, Tekst(a, "ART_KATBR"), Tekst(a, "ART_NAZIV"), doKraja, stanje(Function(d) d < od), doKraja,
+                                   g.Where(Function(x) dan(x) >= od AndAlso dan(x) <= doDat).Sum(Function(x) kolicina(x, "RMS_IZLAZ")),
+                                   g.Where(Function(x) vd(x) = 2 AndAlso dan(x) >= od AndAlso dan(x) <= doDat).Sum(Function(x) kolicina(x, "RMS_IZLAZ")),
+                                   g.Where(Function(x) dan(x) = Today).Sum(Function(x) kolicina(x, "RMS_ULAZ")), DBNull.Value, g.Where(Function(x) dan(x) = Today).Sum(Function(x) kolicina(x, "RMS_IZLAZ")),
+                                   cj("SKC_NC"), cj("SKC_CIJENABEZ"), DBNull.Value, DBNull.Value, cj("SKC_CIJENASA"), DBNull.Value,
+                                   Tekst(a, "ART_NAZIV2"), Tekst(a, "ART_ZAMJENSKI"), Tekst(a, "ART_JM"), Tekst(a, "ART_VRSTA"), Tekst(a, "ART_GRUPA"), Tekst(a, "ART_PROIZVID"), Tekst(cijena, "SKC_OPIS"))
+                    Next
+                Next
+                Return Odgovor(op, New Dictionary(Of String, Object) From {{"XDT", t}, {"sOdgovor", ""}})
+            End If
             If op.Name = "Popust_PopulateGrid" Then
                 ' The invoices' (kinds 2x) lines with a discount (percent or amount) in the warehouses of the kind (VS) in the period.
                 Dim od = CDate(ulaz("OdDat")).Date, doDat = CDate(ulaz("DoDat")).Date
@@ -66,7 +132,6 @@ Partial Public Class Store
                 Return New Dictionary(Of String, Object) From {{"", popusti}, {"sMessage", ""}}
             End If
             ' ProdajaArtiklaInfo: an empty field names every article (partner); group "0" every group.
-            Dim uslov = Function(k As String) Convert.ToString(ulaz(k)).Trim()
             Dim status = CInt(ulaz("StatusKnjizeno"))
             Dim odabrana = Function(s As DataRow) As Boolean
                                Dim z = zag(s), a = artikal(s)

@@ -3,14 +3,14 @@ Imports System.Windows.Forms
 Imports LineWin
 
 ' More goods reports of the VP, MP and PRO pages as the program runs them: a wholesale invoice is saved and posted
-' through its own screens (JobsKnjizenjeTests' seed and helpers), the stand-in cloud server (stubs/CloudServer,
+' through its own screens (JobsKnjizenjeTests' seed and helpers; the article info JobsUpitiTests' seed and documents), the stand-in cloud server (stubs/CloudServer,
 ' in-process on 127.0.0.1) keeps it and works the report out of it (Knjizenje.vb, Izvjestaji2.vb); the report's screen
 ' is opened from the ribbon, once given a mistake its code checks, and its grid or its printed rows are read. The
 ' licence flag GL_PRO is set by the tests and put back.
 Public Class JobsIzvjestaji2Tests
     Implements IDisposable
 
-    Private ReadOnly server As CloudServer.Server
+    Private server As CloudServer.Server
     Private ReadOnly staroPRO As Integer
 
     Public Sub New()
@@ -142,6 +142,48 @@ Public Class JobsIzvjestaji2Tests
             Klik(m.btnOsvjezi)
             Assert.Equal(0, m.GView.RowCount)
             ZatvoriPoruke(Sub() m.Close())
+        End Using
+    End Sub
+
+    ' The article info of the VP page: F2 (the months' sales and purchases) before any search opens nothing; for A1 with
+    ' prices, after the receipt calculation (10 in) and the invoice (4 out), warehouse 1 shows the stock 6, 4 out and sold,
+    ' today's 10 in and 4 out; its purchases are the calculation's line; F2 gives this month's 10 purchased, 4 sold.
+    <Fact>
+    Public Sub ArticleInfoShowsStockSalesPurchasesAndTheMonths()
+        ' The receipt calculation needs JobsUpitiTests' seed: the server is started anew with it.
+        server.Stop()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, JobsUpitiTests.Podaci(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+        JobsUpitiTests.Ucitaj()
+        JobsUpitiTests.Dokumenti()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim a = Otvori(Of RMArtikalInfoForm)(f, f.rpVP, f.btnVPArtikalInfo)
+            ' The period as a person picks it (the screen's own default, "31/12/yyyy", reads only in a day-first culture).
+            a.deOdDatuma.EditValue = New Date(Today.Year, 1, 1)
+            a.deDodatuma.EditValue = New Date(Today.Year, 12, 31)
+            GetType(Form).GetMethod("OnLoad", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(a, New Object() {EventArgs.Empty})
+            Dim tipka = Sub() GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(a, New Object() {New KeyEventArgs(Keys.F2)})
+            tipka()
+            Assert.Empty(f.MdiChildren.OfType(Of RMArtikalInfoProdajaNabavkaMjeseci)())
+            a.txtSifra.Text = "A1"
+            a.rgSkladista.SelectedIndex = 1
+            Klik(a.btnOsvjezi)
+            Dim red = Function(v As DevExpress.XtraGrid.Views.Grid.GridView, kolone As String()) String.Join("|", kolone.Select(Function(k) If(TypeOf v.GetRowCellValue(0, k) Is Decimal, CDec(v.GetRowCellValue(0, k)).ToString("0.##", Globalization.CultureInfo.InvariantCulture), Convert.ToString(v.GetRowCellValue(0, k)))))
+            ' Warehouse, code, stock before the year, stock, available, out, sold, in and out today; the price list's purchase, selling and retail prices.
+            Assert.Equal(1, a.GView.RowCount)
+            Assert.Equal("1|A1|0|6|6|4|4|10|4|1|1.71|2", red(a.GView, {"SKLADISTE", "ART_SIFRA", "POC", "STANJE", "RASPOLOZIVO", "IZLAZ", "PRODAJA", "DNEVNIULAZ", "DNEVNIIZLAZ", "NC", "VPC", "MPC"}))
+            ' The purchase: warehouse, calculation 1 from D1, 10 at the invoice price 1.20.
+            Assert.Equal(1, a.GViewNabavka.RowCount)
+            Assert.Equal("1|1|D1|10|1.2", red(a.GViewNabavka, {"RMZ_SKLADISTE", "RMZ_DOK", "RMZ_PARTNER", "RMS_ULAZ", "RMS_FC"}))
+            tipka()
+            Dim m = f.MdiChildren.OfType(Of RMArtikalInfoProdajaNabavkaMjeseci)().Single()
+            GetType(Form).GetMethod("OnLoad", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(m, New Object() {EventArgs.Empty})
+            ' This month of this year: 10 purchased, 4 sold (last year's columns 0).
+            Dim mjesec = Today.Month.ToString("00") & ":"
+            Assert.Contains(mjesec & FormatNumber(0, 0).PadLeft(11) & "  " & FormatNumber(0, 0).PadLeft(11) & "      " & mjesec & FormatNumber(10, 0).PadLeft(11) & "  " & FormatNumber(4, 0).PadLeft(11), m.memoInfoArtikla.Text)
+            m.Close()
+            ZatvoriPoruke(Sub() a.Close())
         End Using
     End Sub
 
