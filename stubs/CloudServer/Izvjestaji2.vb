@@ -9,12 +9,15 @@
 ' the article info (ArtikalInfo_Datumi: per article named and warehouse, or summed, the stock before the period and up to
 ' its end, out and invoiced in it, in and out today, the price list's prices; no reservations are kept, REZERVACIJA and
 ' the discounted prices stay empty), an article's purchases (ArtikalInfoNabavka: its calculations' lines) and its months
-' (ArtikalInfo_ProdajaNabavkaMjeseci_Selrenia: invoiced out and calculated in per month of the day's year and the one before).
+' (ArtikalInfo_ProdajaNabavkaMjeseci_Selrenia: invoiced out and calculated in per month of the day's year and the one before)
+' and the articles by producer (Report_ArtiProizRazno: the lines of the chosen warehouses, groups, producers and cost
+' centres in the period per article under the grouping fields, quantities and values in and out at the chosen price and the
+' lines' margins in and out; the encrypted partner types are not read).
 Partial Public Class Store
 
     ''' <summary>The answer of one of these reports, or Nothing for any other operation.</summary>
     Private Function Izvjestaji2(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
-        If Not {"Report_Nalozi", "ProdajaArtiklaInfo", "Popust_PopulateGrid", "ArtikalInfo_Datumi", "ArtikalInfoNabavka", "ArtikalInfo_ProdajaNabavkaMjeseci_Selrenia"}.Contains(op.Name) Then Return Nothing
+        If Not {"Report_Nalozi", "ProdajaArtiklaInfo", "Popust_PopulateGrid", "ArtikalInfo_Datumi", "ArtikalInfoNabavka", "ArtikalInfo_ProdajaNabavkaMjeseci_Selrenia", "Report_ArtiProizRazno"}.Contains(op.Name) Then Return Nothing
         SyncLock _lock
             Dim artikli = Redovi(Kept(firma, "Artikli", False))
             Dim grupe = Redovi(Kept(firma, "GrupeArtikala", False))
@@ -107,6 +110,60 @@ Partial Public Class Store
                     Next
                 Next
                 Return Odgovor(op, New Dictionary(Of String, Object) From {{"XDT", t}, {"sOdgovor", ""}})
+            End If
+            If op.Name = "Report_ArtiProizRazno" Then
+                ' The lines (not pro-formas or orders) of the chosen warehouses in the period, of the groups, producers (importers) and
+                ' cost centres (recipients) sent (a table not sent: all), per article under the grouping fields (GroupPolja, in order:
+                ' producer, group, cost centre, warehouse, partner type; each by its name): quantities in and out, the stock, the values
+                ' in (DUGUJE) and out (POTRAZUJE) at the price chosen (KontrolnoPolje 1 purchase, 2 selling, 3 retail), their
+                ' difference, and the margins in and out (the lines' RMS_ULAZMARZAV, RMS_IZLAZMARZAV). The partner types come
+                ' encrypted and are not read.
+                Dim izbor = CType(ulaz("DS"), DataSet)
+                Dim od = CDate(ulaz("odDatuma")).Date, doDat = CDate(ulaz("doDatuma")).Date
+                Dim lista = Function(tabela As String) If(izbor IsNot Nothing AndAlso izbor.Tables.Contains(tabela), izbor.Tables(tabela).Rows.Cast(Of DataRow)().Select(Function(r) Convert.ToString(r(0))).ToList(), Nothing)
+                Dim sklad = lista("tblSklad"), grp = lista("tblArtGrupe"), proiz = If(lista("Proizvodjaci"), lista("Uvoznici")), oj = If(lista("ObrJed"), lista("Primaoci"))
+                Dim obrJed = Redovi(Kept(firma, "ObrJed", False)), skladista = Redovi(Kept(firma, "Sklad", False))
+                Dim partner = Function(sifra As String) partneri.FirstOrDefault(Function(x) Tekst(x, "P_SIFRA") = sifra)
+                Dim proizvodjac = Function(a As DataRow) If(CInt(ulaz("ProizvUvoznik")) = 0, Tekst(a, "ART_PROIZVID"), Tekst(a, "ART_UVOZNIK"))
+                Dim primalac = Function(z As DataRow) If(CInt(ulaz("ObrJedPrimalac")) = 0, Tekst(obrJed.FirstOrDefault(Function(o) Tekst(o, "OJ_ID") = Tekst(z, "RMZ_OBRJED")), "OJ_PLUKASE"), Tekst(partner(Tekst(z, "RMZ_PRIMALAC")), "P_PLUKASE"))
+                Dim vrijednost = Function(k As String) Tekst(grupe.FirstOrDefault(Function(g) Tekst(g, "AGP_ID") = k), "AGP_NAZIV")
+                Dim grupa = Function(polje2 As String, s As DataRow) As String
+                                Dim z = zag(s), a = artikal(s)
+                                Select Case polje2.Substring(polje2.LastIndexOf("."c) + 1)
+                                    Case "ART_PROIZVID" : Return Tekst(partner(Tekst(a, "ART_PROIZVID")), "P_NAZIV")
+                                    Case "ART_GRUPA" : Return vrijednost(Tekst(a, "ART_GRUPA"))
+                                    Case "RMZ_OBRJED" : Return Tekst(obrJed.FirstOrDefault(Function(o) Tekst(o, "OJ_ID") = Tekst(z, "RMZ_OBRJED")), "OJ_NAZIV")
+                                    Case "RMZ_SKLADISTE" : Return Tekst(skladista.FirstOrDefault(Function(o) Tekst(o, "SKL_ID") = Tekst(z, "RMZ_SKLADISTE")), "SKL_NAZIV")
+                                    Case Else : Return Tekst(partner(Tekst(z, "RMZ_PARTNER")), "P_TIPPARTNERA")
+                                End Select
+                            End Function
+                Dim polja = Convert.ToString(ulaz("GroupPolja")).Split("|"c).Where(Function(x) x <> "").ToList()
+                Dim cijena = {"NV", "NV", "VPV", "MPV"}(Math.Max(0, Math.Min(3, CInt(ulaz("KontrolnoPolje")))))
+                Dim odabrane = robna.Where(Function(x) dan(x) >= od AndAlso dan(x) <= doDat AndAlso (sklad Is Nothing OrElse sklad.Contains(Tekst(zag(x), "RMZ_SKLADISTE"))) AndAlso
+                                                        (grp Is Nothing OrElse grp.Contains(Tekst(artikal(x), "ART_GRUPA"))) AndAlso (proiz Is Nothing OrElse proiz.Contains(Tekst(partner(proizvodjac(artikal(x))), "P_PLUKASE"))) AndAlso
+                                                        (oj Is Nothing OrElse oj.Contains(primalac(zag(x))))).ToList()
+                For Each k In {"GRUPA1", "GRUPA2", "GRUPA3", "GRUPA4", "GRUPA5", "SIFRA", "NAZIV"}
+                    t.Columns.Add(k)
+                Next
+                For Each k In {"ULAZ", "IZLAZ", "STANJE", "DUGUJE", "POTRAZUJE", "SALDO", "UMARZA", "RMARZA"}
+                    t.Columns.Add(k, GetType(Decimal))
+                Next
+                For Each g In odabrane.GroupBy(Function(x) String.Join(ChrW(1), polja.Select(Function(pp) grupa(pp, x)).Concat({Convert.ToString(x("RMS_SIFRA"))})))
+                    Dim prvi = g.First(), zbir = Function(k As String) g.Sum(Function(x) kolicina(x, k))
+                    Dim r = t.Rows.Add()
+                    For i = 0 To Math.Min(polja.Count, 5) - 1
+                        r("GRUPA" & (i + 1)) = grupa(polja(i), prvi)
+                    Next
+                    r("SIFRA") = prvi("RMS_SIFRA") : r("NAZIV") = Tekst(artikal(prvi), "ART_NAZIV")
+                    r("ULAZ") = zbir("RMS_ULAZ") : r("IZLAZ") = zbir("RMS_IZLAZ") : r("STANJE") = zbir("RMS_ULAZ") - zbir("RMS_IZLAZ")
+                    r("DUGUJE") = zbir("RMS_ULAZ" & cijena) : r("POTRAZUJE") = zbir("RMS_IZLAZ" & cijena) : r("SALDO") = zbir("RMS_ULAZ" & cijena) - zbir("RMS_IZLAZ" & cijena)
+                    r("UMARZA") = zbir("RMS_ULAZMARZAV") : r("RMARZA") = zbir("RMS_IZLAZMARZAV")
+                Next
+                Dim izvjestaj As New DataSet("ArtProizv")
+                izvjestaj.Tables.Add(t) : t.TableName = "ArtProizvDT"
+                Dim ms As New IO.MemoryStream()
+                izvjestaj.WriteXml(ms, XmlWriteMode.WriteSchema)
+                Return Odgovor(op, New Dictionary(Of String, Object) From {{"data", ms.ToArray()}, {"isZip", False}, {"sMessage", ""}})
             End If
             If op.Name = "Popust_PopulateGrid" Then
                 ' The invoices' (kinds 2x) lines with a discount (percent or amount) in the warehouses of the kind (VS) in the period.

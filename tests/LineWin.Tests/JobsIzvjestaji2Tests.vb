@@ -27,6 +27,16 @@ Public Class JobsIzvjestaji2Tests
         GL_PRO = staroPRO
     End Sub
 
+    ' The receipt calculation (A1 10, A2 20) and the invoice (A1 4, A2 10) of JobsUpitiTests, in warehouse 1: they need its
+    ' seed (the articles' groups, the supplier), so the server is started anew with it.
+    Private Sub UpitiDokumenti()
+        server.Stop()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, JobsUpitiTests.Podaci(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+        JobsUpitiTests.Ucitaj()
+        JobsUpitiTests.Dokumenti()
+    End Sub
+
     ' The posting orders of the VP page: the invoice of K1 (A1 2 x 10, A2 3 x 5) posted on order 10-2 gives the kind 10
     ' and its order 2 of today; printing with no order chosen warns; with the order chosen the print lists the
     ' invoice's two lines with their purchase and retail values out.
@@ -81,6 +91,32 @@ Public Class JobsIzvjestaji2Tests
             Assert.Equal({"A1|Kupac d.o.o.|2|10", "A2|Kupac d.o.o.|3|5"}, osvjezi().OrderBy(Function(x) x).ToArray())
             p.rgKnjizeno.EditValue = 0S
             Assert.Empty(osvjezi())
+            ZatvoriPoruke(Sub() p.Close())
+        End Using
+    End Sub
+
+    ' The articles by producer of the VP page: with no article group ticked it warns; with the group of A1 and A2 ticked,
+    ' this month at the retail price, the calculation's and the invoice's lines are summed per article under the (empty)
+    ' producer, their group and cost centre.
+    <Fact>
+    Public Sub ArticlesByProducerSumTheInvoicedLines()
+        UpitiDokumenti()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim p = JobsKnjizenjeTests.Pokreni(Of ArtikliPoProizvodjacu)(f, f.rpVP, f.btnVPArtikliPoProizvodjacu)
+            Dim grupe = CType(GetType(ArtikliPoProizvodjacu).GetField("selektGrupa", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(p), GridCheckMarkSelection)
+            grupe.ClearSelection()
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(p.btnPrintaj)))
+            grupe.SelectRow(Enumerable.Range(0, p.gViewGrupe.RowCount).Single(Function(i) CStr(p.gViewGrupe.GetRowCellValue(i, "AGP_NAZIV")) = "Namirnice"), True)
+            ' The options as a person ticks them (the hidden screen's radio groups show no choice): producers, cost centres, analytic, retail price.
+            p.rgProizvUvoznik.SelectedIndex = 0 : p.rgObrJedPrimalac.SelectedIndex = 0 : p.rgSintAnalitika.SelectedIndex = 1
+            p.rgCijene.EditValue = CByte(3)
+            Dim redovi = JobsUpitiTests.Ispisano(p.btnPrintaj)
+            ' Code, name, out, stock, value in and out at the retail price (A1 10 x 1.71 x 1.17 in, 4 x 2.00 x 1.17 out); the groups' headers.
+            Dim iznos = Function(x As Decimal) FormatNumber(x, 2)
+            Assert.Equal({"A1|Mlijeko|" & iznos(4) & "|" & iznos(6) & "|" & iznos(17.1D) & "|" & iznos(9.36D), "A2|Hljeb|" & iznos(10) & "|" & iznos(10) & "|" & iznos(17) & "|" & iznos(11.7D)},
+                         redovi.Where(Function(r) r.Length = 10 AndAlso {"A1", "A2"}.Contains(r(0))).Select(Function(r) String.Join("|", r(0), r(1), r(3), r(4), r(5), r(6))).OrderBy(Function(x) x).ToArray())
+            Assert.Contains(redovi, Function(r) r(0) = "Namirnice" AndAlso r(4) = iznos(34.1D) AndAlso r(5) = iznos(21.06D))
             ZatvoriPoruke(Sub() p.Close())
         End Using
     End Sub
@@ -150,12 +186,7 @@ Public Class JobsIzvjestaji2Tests
     ' today's 10 in and 4 out; its purchases are the calculation's line; F2 gives this month's 10 purchased, 4 sold.
     <Fact>
     Public Sub ArticleInfoShowsStockSalesPurchasesAndTheMonths()
-        ' The receipt calculation needs JobsUpitiTests' seed: the server is started anew with it.
-        server.Stop()
-        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, JobsUpitiTests.Podaci(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
-        server.Start()
-        JobsUpitiTests.Ucitaj()
-        JobsUpitiTests.Dokumenti()
+        UpitiDokumenti()
         Using f As New MainForm
             Dim h = f.Handle
             Dim a = Otvori(Of RMArtikalInfoForm)(f, f.rpVP, f.btnVPArtikalInfo)
