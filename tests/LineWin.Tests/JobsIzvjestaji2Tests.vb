@@ -29,12 +29,12 @@ Public Class JobsIzvjestaji2Tests
 
     ' The receipt calculation (A1 10, A2 20) and the invoice (A1 4, A2 10) of JobsUpitiTests, in warehouse 1: they need its
     ' seed (the articles' groups, the supplier), so the server is started anew with it.
-    Private Sub UpitiDokumenti()
+    Private Sub UpitiDokumenti(Optional ByVal dokumenti As Boolean = True)
         server.Stop()
         server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, JobsUpitiTests.Podaci(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
         server.Start()
         JobsUpitiTests.Ucitaj()
-        JobsUpitiTests.Dokumenti()
+        If dokumenti Then JobsUpitiTests.Dokumenti()
     End Sub
 
     ' The posting orders of the VP page: the invoice of K1 (A1 2 x 10, A2 3 x 5) posted on order 10-2 gives the kind 10
@@ -118,6 +118,33 @@ Public Class JobsIzvjestaji2Tests
                          redovi.Where(Function(r) r.Length = 10 AndAlso {"A1", "A2"}.Contains(r(0))).Select(Function(r) String.Join("|", r(0), r(1), r(3), r(4), r(5), r(6))).OrderBy(Function(x) x).ToArray())
             Assert.Contains(redovi, Function(r) r(0) = "Namirnice" AndAlso r(4) = iznos(34.1D) AndAlso r(5) = iznos(21.06D))
             ZatvoriPoruke(Sub() p.Close())
+        End Using
+    End Sub
+
+    ' Each page's item opens one screen with its page's warehouses (VP 1 and 4, MP 2, PRO 3): the articles by producer and
+    ' the norm against the actual out; the posting orders are titled by their page.
+    <Fact>
+    Public Sub EachPagesItemsOpenTheirScreenForThePagesWarehouses()
+        UpitiDokumenti(False)
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim skladista = Function(v As DevExpress.XtraGrid.Views.Grid.GridView) String.Join(",", Enumerable.Range(0, v.RowCount).Select(Function(i) Convert.ToString(v.GetRowCellValue(i, "SKL_ID"))).OrderBy(Function(x) x))
+            For Each par In {Tuple.Create(CObj(f.rpVP), CObj(f.btnVPArtikliPoProizvodjacu), CObj(f.btnVPNormativStvarno), CObj(f.btnVPNaloziKnjizenja), "1,4", 1594),
+                             Tuple.Create(CObj(f.rpMP), CObj(f.btnMPArtikliPoProizvodjacu), CObj(f.btnMPNormativStvarno), CObj(f.btnMPNaloziKnjizenja), "2", 1595),
+                             Tuple.Create(CObj(f.rpPRO), CObj(f.btnPROArtikliPoProizvodjacu), CObj(f.btnPRONormativStvarno), CObj(f.btnPRONaloziKnjizenja), "3", 1596)}
+                Dim a = JobsKnjizenjeTests.Pokreni(Of ArtikliPoProizvodjacu)(f, par.Item1, par.Item2)
+                Assert.Equal(par.Item5, skladista(a.GView))
+                ZatvoriPoruke(Sub() a.Close())
+                a.Dispose()
+                Dim n = JobsKnjizenjeTests.Pokreni(Of RMNormativStvarnoForm)(f, par.Item1, par.Item3)
+                Assert.Equal(par.Item5, skladista(n.GView))
+                ZatvoriPoruke(Sub() n.Close())
+                n.Dispose()
+                Dim o = JobsKnjizenjeTests.Pokreni(Of RMUpitnaNaloziForm)(f, par.Item1, par.Item4)
+                Assert.Equal(LR(par.Item6, -1), o.Text)
+                ZatvoriPoruke(Sub() o.Close())
+                o.Dispose()
+            Next
         End Using
     End Sub
 
