@@ -1,11 +1,13 @@
 ' Stand-in cloud server: more goods reports worked out from the goods documents kept in Roba.vb (family "Robno",
 ' tblRMZag / tblRMSta): the lines of posted orders (Report_Nalozi: each line of the documents posted on the orders named
-' "VN|NALOG|DATNALOG,...", with its kind (VDNaziv: the kind's number, no list of kinds' names is kept), its article's name and group's name and its purchase and retail values in and out) and
+' "VN|NALOG|DATNALOG,...", with its kind (VDNaziv: the kind's number, no list of kinds' names is kept), its article's
+' name and group's name and its purchase and retail values in and out) and
 ' the articles' sales (ProdajaArtiklaInfo: each line of the documents of the kind asked, 2x invoices, 3x pro-formas, of
 ' the articles named by code, catalogue number, name or group, of the buyer or recipient named, posted, unposted or
 ' all, with its warehouse, partner's name, document, quantity out and prices; the count of lines as the message) and
 ' the discounts (Popust_PopulateGrid: each invoice line with a discount, percent or amount, in the warehouses of the kind
-' asked in the period, with its article's and buyer's names; the user's name IME stays empty: the users are the sign-in's, not kept here);
+' asked in the period, with its article's and buyer's names; the user's name IME stays empty: the users are the
+' sign-in's, not kept here);
 ' the article info (ArtikalInfo_Datumi: per article named and warehouse, or summed, the stock before the period and up to
 ' its end, out and invoiced in it, in and out today, the price list's prices; no reservations are kept, REZERVACIJA and
 ' the discounted prices stay empty), an article's purchases (ArtikalInfoNabavka: its calculations' lines) and its months
