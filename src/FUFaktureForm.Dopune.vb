@@ -312,6 +312,13 @@ Partial Public Class FUFaktureForm
         End Using
     End Sub
 
+    ''' <summary>Copies of the warehouse's pro-formas chosen in FUKopiranjePredracuna, dated as it says; the headers reload through PopulateCallbackPuni.</summary>
+    Private Sub btnKopriranjePredracuna_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnKopriranjePredracuna.ItemClick
+        Using f As New FUKopiranjePredracuna With {.mySkladID = mySklad, .myCallBack = AddressOf PopulateCallbackPuni}
+            f.ShowDialog(Me)
+        End Using
+    End Sub
+
     Private Sub Cm_NovaFakturaizPredrn_Click(sender As Object, e As EventArgs) Handles Cm_NovaFakturaizPredrn.Click
         btnServisPredracuni_ItemClick(sender, Nothing)
     End Sub

@@ -870,6 +870,15 @@ Partial Public Class FaktureForm
         tool.ShowRibbonPreview()
     End Sub
 
+    ''' <summary>Lines of the focused invoice made by the service from the groups, makes, brands, makers, importers and ranks ticked in FaktureWizardStavki (its buyer, day and warehouse); the lines reload after.</summary>
+    Private Sub btnServisKreiranjeStavkiWizard_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnServisKreiranjeStavkiWizard.ItemClick
+        If GVZag.FocusedRowHandle < 0 Then Exit Sub
+        Using f As New FaktureWizardStavki With {.uZag = CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID)), .mySklad = _Konto, .myVS = VrstaSkladista, .myVD = vrstaDokumenta,
+                                                 .myKupac = CStr(GVZag.GetFocusedRowCellValue(colRMZ_PARTNER)), .myNaDan = CDate(GVZag.GetFocusedRowCellValue(colRMZ_DATDOK)), .PopulateCallback = AddressOf PopulateCallBackPuniSTA}
+            f.ShowDialog(Me)
+        End Using
+    End Sub
+
     ''' <summary>Lines of the focused invoice from the warehouse's inventory differences on its day (FaktureInvRazlike); the lines reload after.</summary>
     Private Sub btnStavkeInvRazlike_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnStavkeInvRazlike.ItemClick
         If GVZag.FocusedRowHandle < 0 Then Exit Sub
