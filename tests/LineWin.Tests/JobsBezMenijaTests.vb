@@ -106,6 +106,7 @@ Public Class JobsBezMenijaTests
     ' which its "transfer" puts in the article's volume; a height that is no number counts as 0 (volume 0).
     <Fact>
     Public Sub ArticleVolumeIsWorkedOutFromItsDimensions()
+        classTarife.QueueTarife(1) : classArtikliKategorije.QueueGrupeArtikala(1) : classArtikal.QueueArtikli(1) : classSklad.QueueSklad(1)
         Using f As New MainForm
             Dim h = f.Handle
             Dim a = JobsFUTests.Pokreni(Of ArtikliForm)(f, f.rpSIF, f.SIFArtikli)
