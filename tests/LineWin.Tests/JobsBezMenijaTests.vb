@@ -37,6 +37,17 @@ Public Class JobsBezMenijaTests
         s.Columns.Add("RMS_IZLAZVPV", GetType(Decimal)) : s.Columns.Add("RMS_IZLAZMPV", GetType(Decimal))
         s.Rows.Add(11, 1, "U1", 100D, 117D) : s.Rows.Add(12, 1, "U2", 90D, 105.3D) : s.Rows.Add(13, 2, "U1", 40D, 46.8D) : s.Rows.Add(14, 4, "U1", 50D, 58.5D)
         ds.WriteXml(Path.Combine(folder, DemoFirma, "Robno.xml"), XmlWriteMode.WriteSchema)
+        ' The partners again, with five workers (type 256): their start and leave days, one disabled (rank I).
+        Dim p As New DataSet("Partneri")
+        Dim t = p.Tables.Add("tblPartneri")
+        For Each k In {"P_SIFRA", "P_NAZIV", "P_TIP", "P_Aktivno", "P_DOSAO", "P_OTISAO", "P_RANG"}
+            t.Columns.Add(k)
+        Next
+        t.Rows.Add("K1", "Kupac d.o.o.", "254", 1) : t.Rows.Add("D1", "Dobavljac d.o.o.", "254", 1)
+        t.Rows.Add("W1", "Radnik 1", "256", 1, "2020-01-01") : t.Rows.Add("W2", "Radnik 2", "256", 1, "2025-01-01", Nothing, "I")
+        t.Rows.Add("W3", "Radnik 3", "256", 1, "2026-03-01", "2026-12-31") : t.Rows.Add("W4", "Radnik 4", "256", 1, "2020-01-01", "2026-02-28")
+        t.Rows.Add("W5", "Radnik 5", "256", 1, "2026-04-01", Nothing, "I")
+        p.WriteXml(Path.Combine(folder, "Partneri.xml"), XmlWriteMode.IgnoreSchema)
         Return folder
     End Function
 
@@ -129,6 +140,33 @@ Public Class JobsBezMenijaTests
             Assert.Equal(0D, CDec(nula))
             Assert.Equal(0.06D, CDec(a.ceZapremina.EditValue))
             a.Close()
+        End Using
+    End Sub
+
+    ' ObracunPlataForm's levy label opens the disabled-workers levy calculator (ObracunPlataInvalidi) for the header's
+    ' March 2026: of the five workers three work that month (one left in February, one starts in April), one of them
+    ' disabled; at one place per employee the two missing places at the average 1300 and 25 % give 650, which its
+    ' "transfer" puts in the header's levy.
+    <Fact>
+    Public Sub DisabledWorkersLevyIsWorkedOutFromTheWorkersOfTheMonth()
+        classPartneri.QueuePartneri(1)
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim o = JobsFUPlaTests.Pokreni(Of ObracunPlataForm)(f, f.rpPLACE, f.btnPlateObracun)
+            Klik(o.btnNovoZaglavlje)
+            o.txtPLZ_GODINA.Text = "2026"
+            o.lookupPLZ_MJESEC.EditValue = 3S
+            Dim brojevi As Decimal() = Nothing
+            Assert.Equal(0, UDijalogu(Of ObracunPlataInvalidi)(Sub() Klik(o.lblPLZ_INVAL_IZNOS),
+                Sub(d)
+                    brojevi = {CDec(d.ceBrojZaposlenih.EditValue), CDec(d.ceBrojInvalidaUFirmi.EditValue), CDec(d.ceIznosNakdnade.EditValue)}
+                    d.ceSvakih.EditValue = 1D
+                    GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(d.ceSvakih, New Object() {New System.ComponentModel.CancelEventArgs()})
+                    Klik(d.btnPrenesi)
+                End Sub))
+            Assert.Equal({3D, 1D, 0D}, brojevi)
+            Assert.Equal(650D, CDec(o.cePLZ_INVAL_IZNOS.EditValue))
+            o.Close()
         End Using
     End Sub
 
