@@ -1,17 +1,31 @@
 ' Stand-in cloud server: the jobs of screens that no menu opens (JobsBezMenijaTests). The pro-formas to copy
 ' (CloudRM PopulateGridKopiranjePredracuna) are the kept wholesale pro-formas (kind 31) of the warehouse dated in the
 ' range, each with its partner's name, its lines' totals and its posted mark; their copy (KopiranjePredracuna_Kreiraj,
-' NizZags "id,id") keeps each chosen header, under a new id and dated the new date, with its lines.
+' NizZags "id,id") keeps each chosen header, under a new id and dated the new date, with its lines. An invoice's split
+' (CloudRM5 CijepanjeDokumneta, StaNiz "id,id") copies its header under a new id and moves the named lines to it.
 Partial Public Class Store
 
     ''' <summary>The answer of a job of a screen no menu opens, or Nothing for any other operation.</summary>
     Private Function BezMenija(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
-        If op.Contract <> "ICloudRM" OrElse Not {"PopulateGridKopiranjePredracuna", "KopiranjePredracuna_Kreiraj"}.Contains(op.Name) Then Return Nothing
+        If Not ((op.Contract = "ICloudRM" AndAlso {"PopulateGridKopiranjePredracuna", "KopiranjePredracuna_Kreiraj"}.Contains(op.Name)) OrElse (op.Contract = "ICloudRM5" AndAlso op.Name = "CijepanjeDokumneta")) Then Return Nothing
         SyncLock _lock
             Dim ds = Kept(firma, "Robno", True)
             Dim zag = RobnaTabela(ds, "tblRMZag")
             Dim sta = RobnaTabela(ds, "tblRMSta")
             Dim stavke = Function(id As Object) sta.Rows.Cast(Of DataRow)().Where(Function(s) Convert.ToString(s("RMZ_ID")) = Convert.ToString(id)).ToList()
+            If op.Name = "CijepanjeDokumneta" Then
+                Dim izvor = zag.Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) Convert.ToString(r("RMZ_ID")) = Convert.ToString(ulaz("ZagID")))
+                If izvor Is Nothing Then Return New Dictionary(Of String, Object) From {{"", 0}, {"sMessage", ""}}
+                Dim novi = zag.NewRow()
+                novi.ItemArray = izvor.ItemArray
+                novi("RMZ_ID") = NajveciId(ds) + 1
+                zag.Rows.Add(novi)
+                Dim niz = CStr(ulaz("StaNiz")).Split(","c).Select(Function(x) x.Trim()).ToList()
+                For Each s In stavke(izvor("RMZ_ID")).Where(Function(x) niz.Contains(Convert.ToString(x("RMS_ID"))))
+                    s("RMZ_ID") = novi("RMZ_ID")
+                Next
+                Return New Dictionary(Of String, Object) From {{"", novi("RMZ_ID")}, {"sMessage", ""}}
+            End If
             If op.Name = "KopiranjePredracuna_Kreiraj" Then
                 For Each id In CStr(ulaz("NizZags")).Split(","c)
                     Dim izvor = zag.Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) Convert.ToString(r("RMZ_ID")) = id.Trim())

@@ -28,6 +28,11 @@ Public Class JobsBezMenijaTests
         Dim z = ds.Tables.Add("tblRMZag")
         z.Columns.Add("RMZ_ID", GetType(Integer)) : z.Columns.Add("RMZ_SKLADISTE", GetType(Short)) : z.Columns.Add("RMZ_VD", GetType(Short))
         z.Columns.Add("RMZ_DOK") : z.Columns.Add("RMZ_DATDOK", GetType(Date)) : z.Columns.Add("RMZ_PARTNER") : z.Columns.Add("RMZ_KNJIZENO", GetType(Boolean))
+        z.Columns.Add("RMZ_OBRJED").DefaultValue = "1"
+        ' The header's other values as a header the program saved has them (no value left empty).
+        For Each v In GetType(classRMZag).GetProperties().Where(Function(x) x.Name.StartsWith("P") AndAlso x.Name.Length > 4 AndAlso x.Name(3) = "_"c AndAlso x.PropertyType.IsValueType)
+            If Not z.Columns.Contains(v.Name.Substring(4)) Then z.Columns.Add(v.Name.Substring(4), v.PropertyType).DefaultValue = If(v.PropertyType Is GetType(Date), CObj(Today), Activator.CreateInstance(v.PropertyType))
+        Next
         z.Rows.Add(1, 1, 31, "P-1", New Date(Today.Year, 1, 1), "K1", False)
         z.Rows.Add(2, 1, 31, "P-2", Today, "K1", False)
         z.Rows.Add(3, 1, 31, "P-0", New Date(Today.Year - 1, 6, 1), "K1", False)
@@ -36,6 +41,7 @@ Public Class JobsBezMenijaTests
         s.Columns.Add("RMS_ID", GetType(Integer)) : s.Columns.Add("RMZ_ID", GetType(Integer)) : s.Columns.Add("RMS_SIFRA")
         s.Columns.Add("RMS_IZLAZVPV", GetType(Decimal)) : s.Columns.Add("RMS_IZLAZMPV", GetType(Decimal))
         s.Rows.Add(11, 1, "U1", 100D, 117D) : s.Rows.Add(12, 1, "U2", 90D, 105.3D) : s.Rows.Add(13, 2, "U1", 40D, 46.8D) : s.Rows.Add(14, 4, "U1", 50D, 58.5D)
+        s.Rows.Add(15, 4, "U2", 30D, 35.1D) : s.Rows.Add(16, 4, "U2", 20D, 23.4D)
         ds.WriteXml(Path.Combine(folder, DemoFirma, "Robno.xml"), XmlWriteMode.WriteSchema)
         ' The partners again, with five workers (type 256): their start and leave days, one disabled (rank I).
         Dim p As New DataSet("Partneri")
@@ -48,6 +54,7 @@ Public Class JobsBezMenijaTests
         t.Rows.Add("W3", "Radnik 3", "256", 1, "2026-03-01", "2026-12-31") : t.Rows.Add("W4", "Radnik 4", "256", 1, "2020-01-01", "2026-02-28")
         t.Rows.Add("W5", "Radnik 5", "256", 1, "2026-04-01", Nothing, "I")
         p.WriteXml(Path.Combine(folder, "Partneri.xml"), XmlWriteMode.IgnoreSchema)
+        File.WriteAllText(Path.Combine(folder, "SkladUserRights.xml"), String.Format("<SkladUserRights><tblSkladUserRights><SUR_ID>1</SUR_ID><SUR_USERID>{0}</SUR_USERID><SUR_SKLADISTE>1</SUR_SKLADISTE><SUR_VRSTAPRAVA>4</SUR_VRSTAPRAVA></tblSkladUserRights></SkladUserRights>", GetUser.UserID))
         Return folder
     End Function
 
@@ -141,6 +148,43 @@ Public Class JobsBezMenijaTests
             Assert.Equal(0.06D, CDec(a.ceZapremina.EditValue))
             a.Close()
         End Using
+    End Sub
+
+    ' FaktureForm's lines menu "split" (cm_Split) opens FaktureSplitForm over the focused invoice's three lines: "save"
+    ' with none ticked warns; with two ticked the service moves them to a new invoice, which the list gains.
+    <Fact>
+    Public Sub InvoiceLinesAreSplitIntoANewInvoice()
+        classSklad.QueueSklad(1) : classSklad.QueueSkladUserRights(1) : classObrJed.QueueObrJed(1) : classPartneri.QueuePartneri(1)
+        classKonta.QueueKonta(1) : classTarife.QueueTarife(1) : classArtikal.QueueArtikli(1) : OsvjeziMojaFirma(gFirmaGUID)
+        Dim staro = GL_PRO
+        GL_PRO = 1
+        Try
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim fak = JobsFUTests.Pokreni(Of FaktureForm)(f, f.rpVP, f.btnVPFakture)
+                h = fak.Handle
+                Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso fak.GVSta.RowCount = 3))
+                Dim upozorenja = UDijalogu(Of FaktureSplitForm)(Sub() fak.cm_Split.PerformClick(),
+                    Sub(d)
+                        Klik(d.btnSave)
+                        Sacekaj(5)
+                        Dim izbor = CType(GetType(FaktureSplitForm).GetField("selektiranO", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(d), GridCheckMarkSelection)
+                        For Each i In Enumerable.Range(0, d.GVSta.RowCount).Where(Function(x) CStr(d.GVSta.GetRowCellValue(x, "RMS_SIFRA")) = "U2")
+                            izbor.SelectRow(i, True)
+                        Next
+                        Klik(d.btnSave)
+                    End Sub)
+                Assert.Equal(1, upozorenja)
+                Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 2))
+                Dim novi = CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID))
+                Assert.NotEqual(4, novi)
+                Assert.Equal({"U2", "U2"}, classRMSta.PopulateGridStaFakt(novi).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("RMS_SIFRA"))).ToArray())
+                Assert.Equal({"U1"}, classRMSta.PopulateGridStaFakt(4).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("RMS_SIFRA"))).ToArray())
+                ZatvoriPoruke(Sub() fak.Close())
+            End Using
+        Finally
+            GL_PRO = staro
+        End Try
     End Sub
 
     ' ObracunPlataForm's levy label opens the disabled-workers levy calculator (ObracunPlataInvalidi) for the header's
