@@ -187,6 +187,69 @@ Public Class JobsBezMenijaTests
         End Try
     End Sub
 
+    ' GKDnevniForm's "new Galrania entry" (btnNoviGalrania) opens GKSingleGalrania: two lines of order 10 (debit 2020,
+    ' credit 4320) are posted, a line without account is refused with a warning; the journal shows the order and its lines.
+    <Fact>
+    Public Sub GalraniaEntryPostsAnOrderOfTwoLines()
+        classVrsteNaloga.QueueVrsteNaloga(1)
+        Dim vn = classVrsteNaloga.cacheVrsteNaloga.NewRow()
+        vn("VN") = "10" : vn("VN_NAZIV") = "Izvodi" : vn("VN_Aktivno") = 1
+        classVrsteNaloga.Snimi(True, vn)
+        classOpisiKnjizenja.QueueOpisi(1) : classObrJed.QueueObrJed(1) : classKonta.QueueKonta(1)
+        For Each par In {({"2020", "Kupci u zemlji"}), ({"4320", "Dobavljaci u zemlji"})}
+            Dim k = classKonta.cacheKonta.NewRow()
+            k("K_KONTO") = par(0) : k("K_OPISKONTA") = par(1)
+            classKonta.Snimi(True, k)
+        Next
+        Sacekaj(10)
+        ' The journal's table as the main window's start (its exchange) builds it.
+        classGKDnevni.cachoGKMaster_CreateStructure()
+        Dim potvrdi = Sub(c As Control)
+                          GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {New System.ComponentModel.CancelEventArgs})
+                          GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+                      End Sub
+        Dim pro = GL_PRO
+        GL_PRO = 1
+        Try
+            Using f As New MainForm
+                Dim d = JobsAlatiTests.Pokreni(Of GKDnevniForm)(f, f.rpGK, f.GKUnosPodataka)
+                GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(d.btnNoviGalrania, New Object() {Nothing})
+                Dim s = JobsAlatiTests.Ucitaj(f.MdiChildren.OfType(Of GKSingleGalrania)().Single())
+                s.LookUpVN.EditValue = "10"
+                potvrdi(s.LookUpVN)
+                s.txtBrojNaloga.Text = "1"
+                s.deDatumNaloga.EditValue = New Date(Now.Year, 3, 15)
+                For Each stavka In {({"2020", "100", "0"}), ({"4320", "0", "100"})}
+                    s.txtKonto.Text = stavka(0)
+                    potvrdi(s.txtKonto)
+                    s.txtDokument.Text = "IZV-7"
+                    s.deDatumDok.EditValue = New Date(Now.Year, 3, 15)
+                    s.MruOpisKnjizenja.Text = "Izvod 7"
+                    s.ceDuguje.EditValue = CDec(stavka(1))
+                    s.cePotrazuje.EditValue = CDec(stavka(2))
+                    Dim poruke = JobsAlatiTests.TekstoviPoruka(Sub() Klik(s.btnSnimi))
+                    Assert.True(poruke.Count = 0, String.Join(Environment.NewLine, poruke))
+                    Sacekaj(5)
+                Next
+                s.txtKonto.Text = ""
+                s.ceDuguje.EditValue = 50D
+                Assert.Equal(1, ZatvoriPoruke(Sub() Klik(s.btnSnimi)))
+                s.Close()
+                d.Close()
+                Sacekaj(10)
+                d = JobsAlatiTests.Pokreni(Of GKDnevniForm)(f, f.rpGK, f.GKUnosPodataka)
+                Assert.True(SacekajDok(Function() d.GViewTree.RowCount = 1))
+                Assert.Equal("10", d.GViewTree.GetRowCellValue(0, d.collGKM_VN))
+                Assert.True(SacekajDok(Function() d.GView.RowCount = 2))
+                Assert.Equal({100D, 100D}, {CDec(d.GView.GetRowCellValue(0, d.colGKM_DUGUJE)) + CDec(d.GView.GetRowCellValue(1, d.colGKM_DUGUJE)),
+                                            CDec(d.GView.GetRowCellValue(0, d.colGKM_POTRAZUJE)) + CDec(d.GView.GetRowCellValue(1, d.colGKM_POTRAZUJE))})
+                d.Close()
+            End Using
+        Finally
+            GL_PRO = pro
+        End Try
+    End Sub
+
     ' ObracunPlataForm's levy label opens the disabled-workers levy calculator (ObracunPlataInvalidi) for the header's
     ' March 2026: of the five workers three work that month (one left in February, one starts in April), one of them
     ' disabled; at one place per employee the two missing places at the average 1300 and 25 % give 650, which its
