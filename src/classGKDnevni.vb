@@ -46,6 +46,9 @@ Partial Public Class classGKDnevni
             .Columns.Add("GKM_VEZNIID", Type.GetType("System.Int32"))
             .Columns.Add("GKM_GALRANIA", Type.GetType("System.String"))
             .Columns.Add("GKM_GALRANIA2", Type.GetType("System.String"))
+            ' The entry's month and year, which GKSingleReal (and GKSingleForm with the manager licence, the RN and Diners imports) write.
+            .Columns.Add("GKR_MJESEC", Type.GetType("System.Int16"))
+            .Columns.Add("GKR_GODINA", Type.GetType("System.Int16"))
             .Columns.Add("GKM_OPOMENA1", Type.GetType("System.DateTime"))
             .Columns.Add("GKM_OPOMENA2", Type.GetType("System.DateTime"))
             .Columns.Add("GKM_OPOMENA3", Type.GetType("System.DateTime"))

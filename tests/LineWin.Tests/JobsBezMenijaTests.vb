@@ -54,6 +54,8 @@ Public Class JobsBezMenijaTests
         t.Rows.Add("W3", "Radnik 3", "256", 1, "2026-03-01", "2026-12-31") : t.Rows.Add("W4", "Radnik 4", "256", 1, "2020-01-01", "2026-02-28")
         t.Rows.Add("W5", "Radnik 5", "256", 1, "2026-04-01", Nothing, "I")
         p.WriteXml(Path.Combine(folder, "Partneri.xml"), XmlWriteMode.IgnoreSchema)
+        ' A real-estate object, for the real-estate ledger entry.
+        File.WriteAllText(Path.Combine(folder, "RealObjekti.xml"), "<RealObjekti><tblObjekti><OB_ID>1</OB_ID><OB_NAZIV>Poslovni prostor A</OB_NAZIV></tblObjekti></RealObjekti>")
         File.WriteAllText(Path.Combine(folder, "SkladUserRights.xml"), String.Format("<SkladUserRights><tblSkladUserRights><SUR_ID>1</SUR_ID><SUR_USERID>{0}</SUR_USERID><SUR_SKLADISTE>1</SUR_SKLADISTE><SUR_VRSTAPRAVA>4</SUR_VRSTAPRAVA></tblSkladUserRights></SkladUserRights>", GetUser.UserID))
         Return folder
     End Function
@@ -187,15 +189,16 @@ Public Class JobsBezMenijaTests
         End Try
     End Sub
 
-    ' GKDnevniForm's "new Galrania entry" (btnNoviGalrania) opens GKSingleGalrania: two lines of order 10 (debit 2020,
-    ' credit 4320) are posted, a line without account is refused with a warning; the journal shows the order and its lines.
+    ' GKDnevniForm's "new real-estate entry" (btnNovireal, GKSingleReal, with its service and object; the journal still
+    ' empty) and "new Galrania entry" (btnNoviGalrania, GKSingleGalrania): each posts an order of type 10 (1 and 2) of two
+    ' lines, debit 2020 and credit 4320, and refuses a line without account with a warning; the journal shows both.
     <Fact>
-    Public Sub GalraniaEntryPostsAnOrderOfTwoLines()
+    Public Sub GalraniaAndRealEstateEntriesPostAnOrderOfTwoLinesEach()
         classVrsteNaloga.QueueVrsteNaloga(1)
         Dim vn = classVrsteNaloga.cacheVrsteNaloga.NewRow()
         vn("VN") = "10" : vn("VN_NAZIV") = "Izvodi" : vn("VN_Aktivno") = 1
         classVrsteNaloga.Snimi(True, vn)
-        classOpisiKnjizenja.QueueOpisi(1) : classObrJed.QueueObrJed(1) : classKonta.QueueKonta(1)
+        classOpisiKnjizenja.QueueOpisi(1) : classObrJed.QueueObrJed(1) : classKonta.QueueKonta(1) : classArtikal.QueueArtikli(1)
         For Each par In {({"2020", "Kupci u zemlji"}), ({"4320", "Dobavljaci u zemlji"})}
             Dim k = classKonta.cacheKonta.NewRow()
             k("K_KONTO") = par(0) : k("K_OPISKONTA") = par(1)
@@ -212,38 +215,48 @@ Public Class JobsBezMenijaTests
         GL_PRO = 1
         Try
             Using f As New MainForm
-                Dim d = JobsAlatiTests.Pokreni(Of GKDnevniForm)(f, f.rpGK, f.GKUnosPodataka)
-                GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(d.btnNoviGalrania, New Object() {Nothing})
-                Dim s = JobsAlatiTests.Ucitaj(f.MdiChildren.OfType(Of GKSingleGalrania)().Single())
-                s.LookUpVN.EditValue = "10"
-                potvrdi(s.LookUpVN)
-                s.txtBrojNaloga.Text = "1"
-                s.deDatumNaloga.EditValue = New Date(Now.Year, 3, 15)
-                For Each stavka In {({"2020", "100", "0"}), ({"4320", "0", "100"})}
-                    s.txtKonto.Text = stavka(0)
-                    potvrdi(s.txtKonto)
-                    s.txtDokument.Text = "IZV-7"
-                    s.deDatumDok.EditValue = New Date(Now.Year, 3, 15)
-                    s.MruOpisKnjizenja.Text = "Izvod 7"
-                    s.ceDuguje.EditValue = CDec(stavka(1))
-                    s.cePotrazuje.EditValue = CDec(stavka(2))
-                    Dim poruke = JobsAlatiTests.TekstoviPoruka(Sub() Klik(s.btnSnimi))
-                    Assert.True(poruke.Count = 0, String.Join(Environment.NewLine, poruke))
-                    Sacekaj(5)
+                For Each unos In {Tuple.Create("1", GetType(GKSingleReal)), Tuple.Create("2", GetType(GKSingleGalrania))}
+                    Dim d = JobsAlatiTests.Pokreni(Of GKDnevniForm)(f, f.rpGK, f.GKUnosPodataka)
+                    GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(If(unos.Item2 Is GetType(GKSingleReal), d.btnNovireal, d.btnNoviGalrania), New Object() {Nothing})
+                    Dim s = JobsAlatiTests.Ucitaj(f.MdiChildren.Single(Function(x) x.GetType() Is unos.Item2))
+                    ' The screen's controls (two classes of the same fields).
+                    Dim c = Function(ime As String) As Object
+                                Return unos.Item2.GetProperty(ime, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(s)
+                            End Function
+                    c("LookUpVN").EditValue = "10"
+                    potvrdi(c("LookUpVN"))
+                    c("txtBrojNaloga").Text = unos.Item1
+                    c("deDatumNaloga").EditValue = New Date(Now.Year, 3, 15)
+                    For Each stavka In {({"2020", "100", "0"}), ({"4320", "0", "100"})}
+                        c("txtKonto").Text = stavka(0)
+                        potvrdi(c("txtKonto"))
+                        c("txtDokument").Text = "IZV-7"
+                        c("deDatumDok").EditValue = New Date(Now.Year, 3, 15)
+                        c("MruOpisKnjizenja").Text = "Izvod 7"
+                        c("ceDuguje").EditValue = CDec(stavka(1))
+                        c("cePotrazuje").EditValue = CDec(stavka(2))
+                        ' The real-estate entry's service and object (the seeded service U1 and object 1).
+                        If unos.Item2 Is GetType(GKSingleReal) Then c("cboUsluga").EditValue = "U1" : c("cboObjekat").EditValue = c("cboObjekat").Properties.DataSource.Rows(0)("OB_ID")
+                        Dim poruke = JobsAlatiTests.TekstoviPoruka(Sub() Klik(c("btnSnimi")))
+                        Assert.True(poruke.Count = 0, String.Join(Environment.NewLine, poruke))
+                        Sacekaj(5)
+                    Next
+                    c("txtKonto").Text = ""
+                    c("ceDuguje").EditValue = 50D
+                    Assert.Equal(1, ZatvoriPoruke(Sub() Klik(c("btnSnimi"))))
+                    s.Close()
+                    d.Close()
+                    Sacekaj(10)
                 Next
-                s.txtKonto.Text = ""
-                s.ceDuguje.EditValue = 50D
-                Assert.Equal(1, ZatvoriPoruke(Sub() Klik(s.btnSnimi)))
-                s.Close()
-                d.Close()
-                Sacekaj(10)
-                d = JobsAlatiTests.Pokreni(Of GKDnevniForm)(f, f.rpGK, f.GKUnosPodataka)
-                Assert.True(SacekajDok(Function() d.GViewTree.RowCount = 1))
-                Assert.Equal("10", d.GViewTree.GetRowCellValue(0, d.collGKM_VN))
-                Assert.True(SacekajDok(Function() d.GView.RowCount = 2))
-                Assert.Equal({100D, 100D}, {CDec(d.GView.GetRowCellValue(0, d.colGKM_DUGUJE)) + CDec(d.GView.GetRowCellValue(1, d.colGKM_DUGUJE)),
-                                            CDec(d.GView.GetRowCellValue(0, d.colGKM_POTRAZUJE)) + CDec(d.GView.GetRowCellValue(1, d.colGKM_POTRAZUJE))})
-                d.Close()
+                Dim dn = JobsAlatiTests.Pokreni(Of GKDnevniForm)(f, f.rpGK, f.GKUnosPodataka)
+                Assert.True(SacekajDok(Function() dn.GViewTree.RowCount = 2 AndAlso dn.GView.RowCount = 4))
+                Assert.Equal({"1", "2"}, Enumerable.Range(0, 2).Select(Function(i) CStr(dn.GViewTree.GetRowCellValue(i, dn.collGKM_NALOG))).OrderBy(Function(x) x).ToArray())
+                ' Each order: debit 100 on 2020, credit 100 on 4320.
+                For Each nalog In {"1", "2"}
+                    Dim linije = Enumerable.Range(0, 4).Where(Function(i) CStr(dn.GView.GetRowCellValue(i, dn.colGKM_NALOG)) = nalog).ToList()
+                    Assert.Equal({100D, 100D}, {linije.Sum(Function(i) CDec(dn.GView.GetRowCellValue(i, dn.colGKM_DUGUJE))), linije.Sum(Function(i) CDec(dn.GView.GetRowCellValue(i, dn.colGKM_POTRAZUJE)))})
+                Next
+                dn.Close()
             End Using
         Finally
             GL_PRO = pro
