@@ -169,7 +169,7 @@ Partial Public Class Store
         ' The goods documents' deletes, a document made from an order and the rate import (Dokumenti.vb).
         Dim brisanje = Dokument(op, firma, ulaz)
         If brisanje IsNot Nothing Then Return brisanje
-        Dim bezMenija = Me.BezMenija(op, firma, ulaz) : If bezMenija IsNot Nothing Then Return bezMenija ' the pro-formas to copy (BezMenija.vb)
+        Dim bezMenija = Me.BezMenija(op, firma, ulaz) : If bezMenija IsNot Nothing Then Return bezMenija ' pro-forma copies, invoice split (BezMenija.vb)
         ' The goods documents' headers and lines (Roba.vb).
         Dim roba = Robno(op, firma, ulaz)
         If roba IsNot Nothing Then Return roba
