@@ -106,9 +106,20 @@ Partial Public Class Obrazac1450Form
         If sender Is btnNovi Then Novi() Else If sender Is btnIzmjeni Then Izmjeni() Else Brisi()
     End Sub
 
-    ''' <summary>In the editor the button saves (LockBasicWindow relabels it); the printed form itself has no data feed in the program.</summary>
+    ''' <summary>In the editor the button saves (LockBasicWindow relabels it); on the list it prints the focused form
+    ''' (AL1450Report, whose table Obrazac1450_DT has the columns Obrazac1450_Load gives, the editor's field names).</summary>
     Private Sub btnPrintaj_Click(sender As Object, e As EventArgs) Handles btnPrintaj.Click
-        If isLockedWindow Then Snimi()
+        If isLockedWindow Then Snimi() : Return
+        If GView.FocusedRowHandle < 0 Then Return
+        Dim ds As DataSet = Nothing
+        If Not Pozovi(Servis(), Function(ws)
+                                    ds = ws.Obrazac1450_Load(gFirmaGUID, NullToPrazno(GView.GetFocusedRowCellValue("04BR")))
+                                    Return String.Empty
+                                End Function, "Obrazac1450Form-Printaj") OrElse ds Is Nothing OrElse ds.Tables.Count = 0 Then Return
+        Dim rpt As New AL1450Report
+        rpt.Izvjestaji1.Tables("Obrazac1450_DT").Merge(ds.Tables(0), False, MissingSchemaAction.Ignore)
+        Dim pt As New DevExpress.XtraReports.UI.ReportPrintTool(rpt)
+        pt.ShowRibbonPreview()
     End Sub
 
     Private Sub btnIzlaz_Click(sender As Object, e As EventArgs) Handles btnIzlaz.Click

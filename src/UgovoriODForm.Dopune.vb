@@ -128,11 +128,19 @@ Partial Public Class UgovoriODForm
                                                                  End Function, "UgovoriODForm-Kopiraj") Then PopulateGrid(cboGodinaOd.SelectedIndex + 2010)
     End Sub
 
-    ''' <summary>The PDN form of the selected contracts.</summary>
-    Private Sub btnPrintPDN_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPrintPDN.ItemClick
+    ''' <summary>The PDN form of the selected contracts; APR-1036 is the same report in its resident's kind (Vrsta 1).</summary>
+    Private Sub btnPrintPDN_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPrintPDN.ItemClick, btnPrintAPR1036.ItemClick
         Dim niz As String = SelektovaniUgovori()
         If niz = "" Then Return
-        Dim pt As New DevExpress.XtraReports.UI.ReportPrintTool(New UgovoriPDNReport(niz))
+        Dim pt As New DevExpress.XtraReports.UI.ReportPrintTool(New UgovoriPDNReport(niz, If(e.Item Is btnPrintAPR1036, 1, 0)))
+        pt.ShowRibbonPreview()
+    End Sub
+
+    ''' <summary>The JS-3320 form of the selected contracts.</summary>
+    Private Sub btnPrintJS3320_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPrintJS3320.ItemClick
+        Dim niz As String = SelektovaniUgovori()
+        If niz = "" Then Return
+        Dim pt As New DevExpress.XtraReports.UI.ReportPrintTool(New UgovoriJS3320Report(niz))
         pt.ShowRibbonPreview()
     End Sub
 

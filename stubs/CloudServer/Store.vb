@@ -180,6 +180,8 @@ Partial Public Class Store
         If pomocni IsNot Nothing Then Return pomocni
         Dim reversi = Revers(op, firma, ulaz)
         If reversi IsNot Nothing Then Return reversi
+        ' The contracts for work's print data (BezMenija2.vb).
+        Dim ugovoriOD = IspisUgovoraOD(op, firma, ulaz) : If ugovoriOD IsNot Nothing Then Return ugovoriOD
         ' The service's vehicles and work orders, the norms' look-ups, the lease contracts and their Eurostat entries (Servis.vb).
         Dim servisni = Servis(op, firma, ulaz)
         If servisni IsNot Nothing Then Return servisni
