@@ -2,11 +2,34 @@
 ' JS-3320, AUG-1031 and ASD-1032 forms): one row for each kept contract (family UgovoriOD) whose UG_ID is in the list
 ' sent, in table UgovorOD under the names the reports bind (UG_ prefix dropped, the amounts' IZNOS suffix dropped; no BROJ,
 ' which JS-3320 adds itself), with the partner's name and JIB as PartnerIme / PartnerJMB. Tip is not read (its kinds are named nowhere).
+' A travel order's, a vehicle order's and a circular letter's print (CloudAlati PutniNalozi_Print, PutniVozila_Print,
+' CirPisma_Print): the kept row of the family whose key (first column) is the ID sent, in the table the report reads.
 
 Partial Public Class Store
 
-    ''' <summary>The answer of UgovoriOD_PrintObrazaca, or Nothing for any other operation.</summary>
+    ' The print operations of one kept row: the family and the table the report reads.
+    Private Shared ReadOnly IspisiReda As New Dictionary(Of String, String()) From {
+        {"PutniNalozi_Print", {"PutniNalozi", "dtPutniNalozi"}}, {"PutniVozila_Print", {"PutniVozila", "dtPutniVozila"}}, {"CirPisma_Print", {"CirPisma", "CirkularnoPismo_DT"}}}
+
+    ''' <summary>The answer of UgovoriOD_PrintObrazaca or of a print of one kept row, or Nothing for any other operation.</summary>
     Private Function IspisUgovoraOD(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        If IspisiReda.ContainsKey(op.Name) Then
+            Dim ispis As New DataSet(IspisiReda(op.Name)(0))
+            SyncLock _lock
+                Dim ds = Kept(firma, IspisiReda(op.Name)(0), False)
+                If ds IsNot Nothing AndAlso ds.Tables.Count > 0 Then
+                    Dim kopija = ds.Tables(0).Clone()
+                    kopija.TableName = IspisiReda(op.Name)(1)
+                    For Each r In ds.Tables(0).Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x(0)) = Convert.ToString(ulaz("ID")))
+                        kopija.ImportRow(r)
+                    Next
+                    ispis.Tables.Add(kopija)
+                End If
+            End SyncLock
+            Dim odgovorReda As New Dictionary(Of String, Object) From {{"", ispis}}
+            If op.Params.Any(Function(p) p.IsByRef) Then odgovorReda("sMessage") = ""
+            Return odgovorReda
+        End If
         If op.Name <> "UgovoriOD_PrintObrazaca" Then Return Nothing
         Dim t As New DataTable("UgovorOD")
         For Each k In {"ID", "VD", "ENTITET", "PARTNER", "OBRJED", "PartnerIme", "PartnerJMB", "PartnerAdresa", "NaslovIsplate", "OSNOVICAPOREZ2"}

@@ -24,6 +24,10 @@ Public Class JobsBezMenija2Tests
         ds.WriteXml(IO.Path.Combine(folder, "MojaFirma.xml"), XmlWriteMode.IgnoreSchema)
         server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, folder, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
         server.Start()
+        ' The states, cantons and cities (the firm's country and municipality code the reports print) and the firm's record,
+        ' as the program's start loads them.
+        classDrzaveKantoniOpcine.QueueDrzave(1) : classDrzaveKantoniOpcine.QueueKantoni(1) : classDrzaveKantoniOpcine.QueueGradovi(1)
+        OsvjeziMojaFirma(gFirmaGUID)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -56,8 +60,6 @@ Public Class JobsBezMenija2Tests
     ' and JS-3320 of the two contracts saved through the screen list both contractors; with none selected a warning.
     <Fact>
     Public Sub ServiceContractFormsPrintTheSelectedContractsContractors()
-        ' The cities' list (the firm's municipality code on JS-3320) and the firm's record, as the program's start loads them.
-        classDrzaveKantoniOpcine.QueueGradovi(1) : OsvjeziMojaFirma(gFirmaGUID)
         Using f As New MainForm
             JobsFUPlaTests.NapraviRadnikaIObrJed(f, "R1", "Markovic", "1", "Uprava")
             JobsFUPlaTests.NapraviPartnera("R2", "Anic", 256)
@@ -106,6 +108,59 @@ Public Class JobsBezMenija2Tests
             Assert.Contains("Beta", tekst)
             Assert.DoesNotContain("Alfa", tekst)
             o.Close()
+        End Using
+    End Sub
+
+    ' The travel orders and the vehicle orders (AL page): two saved, the list's print of the focused one (ALPutniNaloziReport,
+    ' ALPutniVozilaReport) shows its own driver and place, not the other's.
+    <Fact>
+    Public Sub TravelAndVehicleOrdersPrintTheFocusedOrder()
+        Using f As New MainForm
+            Dim n = JobsFUPlaTests.Pokreni(Of PutniNaloziForm)(f, f.rpALATI, f.ALPutniNalozi)
+            For Each par In {({"0001/2026", "Markovic", "Sarajevo"}), ({"0002/2026", "Anic", "Mostar"})}
+                Klik(n.btnNovi)
+                n.txtPN_BROJ.Text = par(0) : n.txtPN_VOZAC.Text = par(1) : n.txtPN_UMJESTO.Text = par(2)
+                Assert.True(n.Snimi())
+            Next
+            n.Close()
+            n = JobsFUPlaTests.Pokreni(Of PutniNaloziForm)(f, f.rpALATI, f.ALPutniNalozi)
+            n.GView.FocusedRowHandle = n.GView.LocateByValue(0, n.colPN_BROJ, "0002/2026")
+            Dim tekst = TekstPregleda(Sub() Klik(n.btnPrintaj))
+            Assert.Contains("Anic", tekst) : Assert.Contains("Mostar", tekst) : Assert.DoesNotContain("Markovic", tekst)
+            n.Close()
+            Dim v = JobsFUPlaTests.Pokreni(Of PutniVozilaForm)(f, f.rpALATI, f.ALPutniVozila)
+            For Each par In {({"0001/2026", "Markovic", "Zenica"}), ({"0002/2026", "Anic", "Split"})}
+                Klik(v.btnNovi)
+                v.txtPV_BROJ.Text = par(0) : v.txtPV_VOZAC.Text = par(1) : v.txtPV_RELACIJA.Text = par(2)
+                Assert.True(v.Snimi())
+            Next
+            v.Close()
+            v = JobsFUPlaTests.Pokreni(Of PutniVozilaForm)(f, f.rpALATI, f.ALPutniVozila)
+            v.GView.FocusedRowHandle = v.GView.LocateByValue(0, v.colPV_BROJ, "0001/2026")
+            tekst = TekstPregleda(Sub() Klik(v.btnPrintaj))
+            Assert.Contains("Markovic", tekst) : Assert.Contains("Zenica", tekst) : Assert.DoesNotContain("Anic", tekst)
+            v.Close()
+        End Using
+    End Sub
+
+    ' The circular letters (AL page): two saved, the list's print of the focused one (ALCirPismaReport) shows its subject
+    ' and text, not the other's.
+    <Fact>
+    Public Sub CircularLetterPrintsTheFocusedLetter()
+        Using f As New MainForm
+            Dim c = JobsFUPlaTests.Pokreni(Of CirkularnaPismaForm)(f, f.rpALATI, f.ALCirkularnaPisma)
+            Dim idovi As New List(Of Integer)
+            For Each par In {({"1/2026", "Cijene", "Nove cijene vrijede."}), ({"2/2026", "Praznici", "Ne radimo."})}
+                Klik(c.btnNovi)
+                c.txtBROJ.Text = par(0) : c.txtPREDMET.Text = par(1) : c.meTEKST.Text = par(2)
+                idovi.Add(c.Snimi())
+            Next
+            c.Close()
+            c = JobsFUPlaTests.Pokreni(Of CirkularnaPismaForm)(f, f.rpALATI, f.ALCirkularnaPisma)
+            c.GView.FocusedRowHandle = c.GView.LocateByValue(0, c.colID, idovi(1))
+            Dim tekst = TekstPregleda(Sub() Klik(c.btnPrintaj))
+            Assert.Contains("Praznici", tekst) : Assert.Contains("Ne radimo.", tekst) : Assert.DoesNotContain("Cijene", tekst)
+            c.Close()
         End Using
     End Sub
 
