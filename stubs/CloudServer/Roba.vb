@@ -110,6 +110,15 @@ Partial Public Class Store
                     r("RMZ_SKLADISTE2") = r("RMZ_ISPORUKA_BROJ") : r("RMZ_TKM2") = r("RMZ_TKM") : r("X") = 0
                 Next
             End If
+            ' An invoice's list gives its amounts without and with tax (VPV, MPV): the sums of its lines.
+            If op.Name = "PopulateGridFaktZagByte" AndAlso Not kopija.Columns.Contains("MPV") Then
+                kopija.Columns.Add("VPV", GetType(Decimal)) : kopija.Columns.Add("MPV", GetType(Decimal))
+                Dim stavke = RobnaTabela(ds, "tblRMSta")
+                For Each r As DataRow In kopija.Rows
+                    Dim svoje = stavke.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("RMZ_ID")) = Convert.ToString(r(0)))
+                    r("VPV") = svoje.Sum(Function(x) If(IsDBNull(x("RMS_IZLAZVPV")), 0D, CDec(x("RMS_IZLAZVPV")))) : r("MPV") = svoje.Sum(Function(x) If(IsDBNull(x("RMS_IZLAZMPV")), 0D, CDec(x("RMS_IZLAZMPV"))))
+                Next
+            End If
             ' A transfer's lines name the receiving side's prices (of its incoming line, RMS_OTACID).
             If op.Name = "PopulateGridPrijenosniceSta" Then
                 kopija.Columns.Add("RMS_NC2", GetType(Decimal)) : kopija.Columns.Add("RMS_MPC2", GetType(Decimal))

@@ -158,6 +158,7 @@ Partial Public Class Store
         Dim avansne = AvansneFakture(op, firma, ulaz) : If avansne IsNot Nothing Then Return avansne
         ' The consolidated supplier order made from the customer orders and the supplier order's proposing wizards (Narudzbe.vb).
         Dim zbirne = ZbirneNarudzbe(op, firma, ulaz) : If zbirne IsNot Nothing Then Return zbirne
+        Dim podforma = Podforme(op, firma, ulaz) : If podforma IsNot Nothing Then Return podforma ' the documents' sub-dialogs (Podforme.vb)
         ' The goods inquiries, worked out from the goods documents that Roba.vb keeps (Kartice.vb).
         Dim upit = RobniUpiti(op, firma, ulaz)
         If upit IsNot Nothing Then Return upit

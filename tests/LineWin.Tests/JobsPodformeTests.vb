@@ -1,0 +1,88 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports LineWin
+
+' The sub-dialogs that the documents' screens open from their own buttons and menus (issue 20): each host screen is
+' opened from its ribbon item, the dialog from the host, and what the dialog did is read back on the host. The
+' documents' seeds, code lists and the invoice screen's helpers are JobsFaktureTests' own (called, not copied).
+Public Class JobsPodformeTests
+    Implements IDisposable
+
+    Private ReadOnly server As CloudServer.Server
+
+    Private Shared Function Fakture(ByVal ime As String, ParamArray ByVal args As Object()) As Object
+        Return GetType(JobsFaktureTests).GetMethod(ime, BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, args)
+    End Function
+
+    Public Sub New()
+        Prijavi()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, CStr(Fakture("Podaci")), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        server.Stop()
+    End Sub
+
+    Private Shared Sub KlikBar(ByVal b As DevExpress.XtraBars.BarItem)
+        GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b, New Object() {Nothing})
+    End Sub
+
+    ' An invoice's lines added several at once, then its instalment plan. The invoice list's "add several lines" opens the
+    ' warehouse's price list; the two codes given a quantity come as two lines of
+    ' the invoice at their price list's prices. The plan of the reopened invoice (its total 40.95) refuses a count of
+    ' instalments that is no number, then makes three monthly instalments of the total.
+    <Fact>
+    Public Sub InvoiceTakesSeveralLinesAtOnceAndItsInstalmentPlan()
+        Fakture("Sifre")
+        Dim staro = GL_PRO
+        GL_PRO = 1
+        Try
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim fak = CType(Fakture("Otvorena", f, f.rpVP, f.btnVPFakture), FaktureForm)
+                Klik(fak.btnNovoZaglavlje)
+                ZatvoriPoruke(Sub() Fakture("Unesi", fak.txtKupac, "K1"))
+                Fakture("Unesi", fak.txtKontoPar, "2110")
+                Fakture("Unesi", fak.txtObrJed, "1")
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(fak.btnSnimiZag)))
+                Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID)) > 0))
+                KlikBar(fak.btnDodavanjeViseStavki)
+                Dim vise = Application.OpenForms.OfType(Of FaktureDodavanjeViseStavki)().Single()
+                Assert.True(SacekajDok(Function() vise.GV.RowCount = 2))
+                For i = 0 To vise.GV.RowCount - 1
+                    vise.GV.SetRowCellValue(i, vise.colKOLICINA, If(CStr(vise.GV.GetRowCellValue(i, vise.colART_SIFRA)) = "A1", 2D, 3D))
+                Next
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(vise.btnNastavi)))
+                Assert.True(vise.IsDisposed)
+                Assert.True(SacekajDok(Function() fak.GVSta.RowCount = 2))
+                Assert.Equal(35D, Enumerable.Range(0, 2).Sum(Function(i) CDec(fak.GVSta.GetRowCellValue(i, fak.colRMS_IZLAZVPV))))
+                Assert.Equal(40.95D, Enumerable.Range(0, 2).Sum(Function(i) CDec(fak.GVSta.GetRowCellValue(i, fak.colRMS_IZLAZMPV))))
+                ZatvoriPoruke(Sub() fak.Close())
+            End Using
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim fak = CType(Fakture("Otvorena", f, f.rpVP, f.btnVPFakture), FaktureForm)
+                Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1))
+                fak.cm_OtplatniPlan.PerformClick()
+                Dim plan = Application.OpenForms.OfType(Of FaktureOtplatniForm)().Single()
+                Assert.Equal(FormatNumber(40.95, 2), plan.txtMPV.Text)
+                Assert.Equal(0, plan.GView.RowCount)
+                plan.txtBrojRata.Text = "tri"
+                Assert.Equal(1, ZatvoriPoruke(Sub() Klik(plan.btnKreiraj)))
+                Assert.Equal(0, plan.GView.RowCount)
+                plan.txtBrojRata.Text = "3"
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(plan.btnKreiraj)))
+                Assert.Equal(3, plan.GView.RowCount)
+                Assert.Equal({13.65D, 13.65D, 13.65D}, Enumerable.Range(0, 3).Select(Function(i) CDec(plan.GView.GetRowCellValue(i, plan.colFAO_RATA))).ToArray())
+                Assert.Equal(CDate(plan.deDatumPrveRate.EditValue).AddMonths(2), CDate(plan.GView.GetRowCellValue(2, plan.colFAO_DATUM)))
+                plan.Close()
+                ZatvoriPoruke(Sub() fak.Close())
+            End Using
+        Finally
+            GL_PRO = staro
+        End Try
+    End Sub
+
+End Class
