@@ -29,6 +29,31 @@ Public Class JobsPodformeTests
         GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b, New Object() {Nothing})
     End Sub
 
+    ''' <summary>Runs the call that shows a modal dialog of type T and does the work on it once it is open.</summary>
+    Private Shared Sub UDijalogu(Of T As Form)(ByVal poziv As Action, ByVal rad As Action(Of T))
+        Using tm As New Timer With {.Interval = 100}
+            AddHandler tm.Tick, Sub()
+                                    Dim d = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
+                                    If d Is Nothing Then Exit Sub
+                                    tm.Stop()
+                                    rad(d)
+                                End Sub
+            tm.Start()
+            poziv()
+        End Using
+    End Sub
+
+    ''' <summary>A new wholesale invoice to buyer K1 on the invoice screen, saved; gives its id.</summary>
+    Private Shared Function NovaFaktura(ByVal fak As FaktureForm) As Integer
+        Klik(fak.btnNovoZaglavlje)
+        ZatvoriPoruke(Sub() Fakture("Unesi", fak.txtKupac, "K1"))
+        Fakture("Unesi", fak.txtKontoPar, "2110")
+        Fakture("Unesi", fak.txtObrJed, "1")
+        Assert.Equal(0, ZatvoriPoruke(Sub() Klik(fak.btnSnimiZag)))
+        Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID)) > 0))
+        Return CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID))
+    End Function
+
     ' An invoice's lines added several at once, then its instalment plan. The invoice list's "add several lines" opens the
     ' warehouse's price list; the two codes given a quantity come as two lines of
     ' the invoice at their price list's prices. The plan of the reopened invoice (its total 40.95) refuses a count of
@@ -42,12 +67,7 @@ Public Class JobsPodformeTests
             Using f As New MainForm
                 Dim h = f.Handle
                 Dim fak = CType(Fakture("Otvorena", f, f.rpVP, f.btnVPFakture), FaktureForm)
-                Klik(fak.btnNovoZaglavlje)
-                ZatvoriPoruke(Sub() Fakture("Unesi", fak.txtKupac, "K1"))
-                Fakture("Unesi", fak.txtKontoPar, "2110")
-                Fakture("Unesi", fak.txtObrJed, "1")
-                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(fak.btnSnimiZag)))
-                Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID)) > 0))
+                NovaFaktura(fak)
                 KlikBar(fak.btnDodavanjeViseStavki)
                 Dim vise = Application.OpenForms.OfType(Of FaktureDodavanjeViseStavki)().Single()
                 Assert.True(SacekajDok(Function() vise.GV.RowCount = 2))
@@ -78,6 +98,47 @@ Public Class JobsPodformeTests
                 Assert.Equal({13.65D, 13.65D, 13.65D}, Enumerable.Range(0, 3).Select(Function(i) CDec(plan.GView.GetRowCellValue(i, plan.colFAO_RATA))).ToArray())
                 Assert.Equal(CDate(plan.deDatumPrveRate.EditValue).AddMonths(2), CDate(plan.GView.GetRowCellValue(2, plan.colFAO_DATUM)))
                 plan.Close()
+                ZatvoriPoruke(Sub() fak.Close())
+            End Using
+        Finally
+            GL_PRO = staro
+        End Try
+    End Sub
+
+    ' A line's discounts (its discount button): of the four slots, 10 % without a name (named "Osnovni"), "Akcija" 5 % and
+    ' "Sezona" with no amount (left out); the line takes the total 14.5 % (1 - 0.90 * 0.95) and is saved at 2 x 10 less it.
+    <Fact>
+    Public Sub InvoiceLineTakesItsDiscountsFromTheDiscountsDialog()
+        Fakture("Sifre")
+        Dim staro = GL_PRO
+        GL_PRO = 1
+        Try
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim fak = CType(Fakture("Otvorena", f, f.rpVP, f.btnVPFakture), FaktureForm)
+                NovaFaktura(fak)
+                Klik(fak.btnNovaStavka)
+                Assert.True(CBool(Fakture("Unesi", fak.txtSifra, "A1")))
+                Assert.True(SacekajDok(Function() IsNumeric(fak.lblSkladRaspolozivo.Text)))
+                fak.ceKolicina.EditValue = 2D
+                Fakture("Unesi", fak.ceKolicina, "2")
+                fak.ceVPC.EditValue = 10D
+                Fakture("Unesi", fak.ceVPC, "10")
+                UDijalogu(Of FakturePopustiForm)(Sub() Klik(fak.btnPopustOpis),
+                                                 Sub(d)
+                                                     d.cePopust1.EditValue = 10D
+                                                     d.txtPopust2.Text = "Akcija" : d.cePopust2.EditValue = 5D
+                                                     d.txtPopust3.Text = "Sezona"
+                                                     Klik(d.btnPrenesi)
+                                                 End Sub)
+                Assert.Equal(14.5D, CDec(fak.cePopustPos.EditValue))
+                Assert.Equal("Osnovni + Akcija", fak.txtPopustOpis.Text)
+                Fakture("Tekstovi", CType(Sub() Klik(fak.btnSnimiSta), Action))
+                Assert.True(SacekajDok(Function() fak.GVSta.RowCount = 1 AndAlso CInt(fak.GVSta.GetRowCellValue(0, fak.colRMS_ID)) > 0))
+                Assert.Equal(14.5D, CDec(fak.GVSta.GetRowCellValue(0, fak.colRMS_POPUSTPOS)))
+                Assert.Equal(17.1D, CDec(fak.GVSta.GetRowCellValue(0, fak.colRMS_IZLAZVPV)))
+                Klik(fak.btnOtkaziSta)
+                Sacekaj(10)
                 ZatvoriPoruke(Sub() fak.Close())
             End Using
         Finally
