@@ -2,7 +2,8 @@
 ' Several lines at once (Fakture_ImportDS_Excel_Simple): each code and quantity sent becomes a line of the invoice with
 ' its price, discount and the article's tariff; an invoice's instalment plan (Fakture_OP_Kreiraj, _PopulateGrid,
 ' _Obrisi): the number of instalments from the first date monthly, equal parts of the total (or of the amount without
-' tax, the tax all in the first instalment), the last taking the rounding; nothing is marked paid.
+' tax, the tax all in the first instalment), the last taking the rounding; nothing is marked paid. A calculation's price
+' check (KontrolaCijena_PopulateGrid): its lines' prices against the warehouse's price list.
 Partial Public Class Store
 
     ''' <summary>The answer of one of the operations above, or Nothing for any other operation.</summary>
@@ -32,6 +33,37 @@ Partial Public Class Store
                     Next
                 End SyncLock
                 Return New Dictionary(Of String, Object) From {{"", ""}}
+            Case "KontrolaCijena_PopulateGrid"
+                ' A calculation's price check: each line's prices against its warehouse's price list (Cjen), the differences
+                ' line less list (FC against the list's purchase price, the last one kept: VPCNETOZadnja).
+                Dim t As New DataTable("Stavke")
+                For Each k In {"RMZ_ID", "RMZ_DOK", "RMS_SIFRA", "ART_KATBR", "ART_NAZIV", "ART_GRUPA", "AGP_NAZIV", "ART_RANG"}
+                    t.Columns.Add(k)
+                Next
+                For Each k In {"RMS_ULAZ", "RMS_FC", "VPCNETOZadnja", "RazlikaNC", "RMS_VPC", "SKC_CIJENABEZ", "RazlikaVPC", "RMS_MPC", "SKC_CIJENASA", "RazlikaMPC", "MINMARZA", "MarzaPosto"}
+                    t.Columns.Add(k, GetType(Decimal))
+                Next
+                Dim artikli = Redovi(Kept(firma, "Artikli", False))
+                Dim cijene = Redovi(Kept(firma, "SkladCijene_Stream", False))
+                Dim broj = Function(r As DataRow, k As String) If(r Is Nothing OrElse Not r.Table.Columns.Contains(k) OrElse IsDBNull(r(k)), 0D, CDec(Val(Convert.ToString(r(k)).Replace(",", "."))))
+                Dim tekst = Function(r As DataRow, k As String) If(r Is Nothing OrElse Not r.Table.Columns.Contains(k), "", Convert.ToString(r(k)))
+                SyncLock _lock
+                    Dim ds = Kept(firma, "Robno", True)
+                    Dim zag = RobnaTabela(ds, "tblRMZag").Select("RMZ_ID = " & CInt(ulaz("ZagID"))).FirstOrDefault()
+                    If zag IsNot Nothing Then
+                        For Each s In RobnaTabela(ds, "tblRMSta").Select("RMZ_ID = " & CInt(ulaz("ZagID")))
+                            Dim sifra = Convert.ToString(s("RMS_SIFRA"))
+                            Dim a = artikli.FirstOrDefault(Function(x) tekst(x, "ART_SIFRA") = sifra)
+                            Dim c = cijene.FirstOrDefault(Function(x) tekst(x, "SKC_SIFRA") = sifra AndAlso tekst(x, "SKC_SKLADISTE") = Convert.ToString(zag("RMZ_SKLADISTE")))
+                            t.Rows.Add(zag("RMZ_ID"), zag("RMZ_DOK"), sifra, tekst(a, "ART_KATBR"), tekst(a, "ART_NAZIV"), tekst(a, "ART_GRUPA"), "", tekst(a, "ART_RANG"),
+                                       broj(s, "RMS_ULAZ"), broj(s, "RMS_FC"), broj(c, "SKC_NC"), broj(s, "RMS_FC") - broj(c, "SKC_NC"), broj(s, "RMS_VPC"), broj(c, "SKC_CIJENABEZ"), broj(s, "RMS_VPC") - broj(c, "SKC_CIJENABEZ"),
+                                       broj(s, "RMS_MPC"), broj(c, "SKC_CIJENASA"), broj(s, "RMS_MPC") - broj(c, "SKC_CIJENASA"), broj(c, "SKC_MINMARZA"), broj(s, "RMS_MARZA"))
+                        Next
+                    End If
+                End SyncLock
+                Dim pogled As New DataSet("Grid")
+                pogled.Tables.Add(t)
+                Return New Dictionary(Of String, Object) From {{"", pogled}, {"sErr", ""}}
             Case "Fakture_OP_Kreiraj", "Fakture_OP_PopulateGrid", "Fakture_OP_Obrisi"
                 SyncLock _lock
                     Dim ds = Kept(firma, "OtplatniPlan", True)

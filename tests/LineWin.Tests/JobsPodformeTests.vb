@@ -9,11 +9,23 @@ Imports LineWin
 Public Class JobsPodformeTests
     Implements IDisposable
 
-    Private ReadOnly server As CloudServer.Server
+    Private server As CloudServer.Server
 
     Private Shared Function Fakture(ByVal ime As String, ParamArray ByVal args As Object()) As Object
         Return GetType(JobsFaktureTests).GetMethod(ime, BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, args)
     End Function
+
+    Private Shared Function RM(ByVal ime As String, ParamArray ByVal args As Object()) As Object
+        Return GetType(JobsRMTests).GetMethod(ime, BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, args)
+    End Function
+
+    ''' <summary>The server again with the goods documents' seed of JobsRMTests (suppliers, accounts, four warehouses' prices), loaded.</summary>
+    Private Sub RobnoSjeme()
+        server.Stop()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, CStr(RM("Podaci")), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+        RM("Ucitaj")
+    End Sub
 
     Public Sub New()
         Prijavi()
@@ -143,6 +155,64 @@ Public Class JobsPodformeTests
             End Using
         Finally
             GL_PRO = staro
+        End Try
+    End Sub
+
+    ' A calculation's price check (its ribbon item): a receipt in wholesale warehouse 1 with A1 at the list's selling price
+    ' and A2 above it; the check shows each line's invoice price against the list's purchase price and its selling prices
+    ' against the list's, and its "changed VPC" filter keeps only A2.
+    <Fact>
+    Public Sub CalculationsPriceCheckShowsItsLinesAgainstThePriceList()
+        RobnoSjeme()
+        Dim staro = {GL_ROBNO, GL_PRO}
+        GL_ROBNO = 1 : GL_PRO = 1
+        Try
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim k = Otvori(Of KalkulacijeForm)(f, f.rpVP, f.btnVPKalkulacije)
+                RM("Ucitana", k)
+                Assert.True(SacekajDok(Function() k.GCZag.DataSource IsNot Nothing))
+                Klik(k.btnNovoZaglavlje)
+                RM("Unesi", k.txtDobavljac, "D1")
+                RM("Unesi", k.txtKontoPar, "4320")
+                RM("Unesi", k.txtKontoUlazniPDV, "2700")
+                RM("Unesi", k.txtFakturaDobav, "F-17")
+                k.txtBroj.Text = "1"
+                k.deDatumFaktura.EditValue = Today
+                k.ceNetoFaktVrijednostEUR.EditValue = 117D
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(k.btnSnimiZag)))
+                Assert.True(SacekajDok(Function() k.GVZag.RowCount = 1 AndAlso CInt(k.GVZag.GetFocusedRowCellValue(k.colRMZ_ID)) > 0))
+                ' No lines yet: the check has nothing to show and does not open.
+                KlikBar(k.btnKontrolaCijena)
+                Assert.Empty(f.MdiChildren.OfType(Of RMKontrolaCijenaForm)())
+                ZatvoriPoruke(Sub() Klik(k.btnNovaStavka))
+                For Each st In {({"A1", 10D, 1.2D, 1.71D}), ({"A2", 20D, 0.6D, 0.9D})}
+                    RM("Unesi", k.txtSifraA, st(0))
+                    For Each p In {Tuple.Create(CObj(k.ceKolicinaA), st(1)), Tuple.Create(CObj(k.ceFCA), st(2)), Tuple.Create(CObj(k.ceVPCA), st(3))}
+                        Dim polje As Object = p.Item1
+                        polje.EditValue = p.Item2
+                        RM("Unesi", polje, CStr(p.Item2))
+                    Next
+                    Assert.Equal(0, ZatvoriPoruke(Sub() Klik(k.btnSnimiSta)))
+                Next
+                Assert.True(SacekajDok(Function() k.GVSta.RowCount = 2 AndAlso Enumerable.Range(0, 2).All(Function(i) CInt(k.GVSta.GetRowCellValue(i, "RMS_ID")) > 0)))
+                ZatvoriPoruke(Sub() Klik(k.btnOtkaziSta))
+                KlikBar(k.btnKontrolaCijena)
+                Dim kc = f.MdiChildren.OfType(Of RMKontrolaCijenaForm)().Single()
+                RM("Ucitana", kc)
+                Assert.True(SacekajDok(Function() kc.gView.RowCount = 2))
+                Dim red = Function(sifra As String) kc.gView.LocateByValue(0, kc.gView.Columns("RMS_SIFRA"), sifra)
+                Assert.Equal({0.2D, 0D}, {CDec(kc.gView.GetRowCellValue(red("A1"), kc.colRazlikaNC)), CDec(kc.gView.GetRowCellValue(red("A1"), kc.colRazlikaVPC))})
+                Assert.Equal({0.1D, 0.05D}, {CDec(kc.gView.GetRowCellValue(red("A2"), kc.colRazlikaNC)), CDec(kc.gView.GetRowCellValue(red("A2"), kc.colRazlikaVPC))})
+                kc.chkVPCRazlicit.Checked = True
+                Assert.Equal(1, kc.gView.RowCount)
+                Assert.Equal("A2", kc.gView.GetRowCellValue(0, "RMS_SIFRA"))
+                kc.Close()
+                Sacekaj(10)
+                ZatvoriPoruke(Sub() k.Close())
+            End Using
+        Finally
+            GL_ROBNO = staro(0) : GL_PRO = staro(1)
         End Try
     End Sub
 
