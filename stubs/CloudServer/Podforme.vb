@@ -3,7 +3,8 @@
 ' its price, discount and the article's tariff; an invoice's instalment plan (Fakture_OP_Kreiraj, _PopulateGrid,
 ' _Obrisi): the number of instalments from the first date monthly, equal parts of the total (or of the amount without
 ' tax, the tax all in the first instalment), the last taking the rounding; nothing is marked paid. A calculation's price
-' check (KontrolaCijena_PopulateGrid): its lines' prices against the warehouse's price list.
+' check (KontrolaCijena_PopulateGrid): its lines' prices against the warehouse's price list. A wholesale line's retail
+' calculation (KalkMP_Grid, and the DTMP table its save sends): per retail warehouse, kept for the line and set as its prices.
 Partial Public Class Store
 
     ''' <summary>The answer of one of the operations above, or Nothing for any other operation.</summary>
@@ -64,6 +65,35 @@ Partial Public Class Store
                 Dim pogled As New DataSet("Grid")
                 pogled.Tables.Add(t)
                 Return New Dictionary(Of String, Object) From {{"", pogled}, {"sErr", ""}}
+            Case "KalkMP_Grid"
+                ' A wholesale line's retail calculation: the retail warehouses' rows kept for the line, else one for each retail
+                ' warehouse (kind 2) from its price list's retail price of the code, on the base sent (the margin worked back
+                ' from that price, no dependent costs, as the dialog works back a typed price).
+                Dim t As New DataTable("KalkMP")
+                t.Columns.Add("SKL_ID", GetType(Integer)) : t.Columns.Add("SKL_NAZIV")
+                For Each k In {"KMP_OSNOVICA", "KMP_ZAV_POSTO", "KMP_MAR_POSTO", "KMP_VPC", "KMP_POREZ", "KMP_MPC"}
+                    t.Columns.Add(k, GetType(Decimal))
+                Next
+                t.Columns.Add("FFLAG", GetType(Integer))
+                Dim osnovica = CDec(ulaz("Osnovica")), posto = CDec(ulaz("PorezPos")), sifra = Convert.ToString(ulaz("Sifra"))
+                Dim pamti = Kept(firma, "KalkMP", False)
+                Dim svoji = If(pamti Is Nothing OrElse pamti.Tables.Count = 0, New DataRow() {}, pamti.Tables(0).Select("RMS_ID = " & CInt(ulaz("StaID"))))
+                Dim cijene = Redovi(Kept(firma, "SkladCijene_Stream", False))
+                For Each s In Redovi(Kept(firma, "Sklad", False)).Where(Function(x) Convert.ToString(x("SKL_VRSTA_SKLADISTA")) = "2")
+                    Dim id = CInt(s("SKL_ID"))
+                    Dim bio = svoji.FirstOrDefault(Function(x) CInt(x("SKL_ID")) = id)
+                    If bio IsNot Nothing Then
+                        t.Rows.Add(id, s("SKL_NAZIV"), bio("KMP_OSNOVICA"), bio("KMP_ZAV_POSTO"), bio("KMP_MAR_POSTO"), bio("KMP_VPC"), bio("KMP_POREZ"), bio("KMP_MPC"), 0)
+                        Continue For
+                    End If
+                    Dim c = cijene.FirstOrDefault(Function(x) Convert.ToString(x("SKC_SKLADISTE")) = CStr(id) AndAlso Convert.ToString(x("SKC_SIFRA")) = sifra)
+                    Dim mpc = If(c Is Nothing OrElse IsDBNull(c("SKC_CIJENASA")), 0D, CDec(Val(Convert.ToString(c("SKC_CIJENASA")).Replace(",", "."))))
+                    Dim porez = Math.Round(mpc * posto / (posto + 100), 10)
+                    t.Rows.Add(id, s("SKL_NAZIV"), osnovica, 0D, If(osnovica = 0, 0D, Math.Round((mpc - porez - osnovica) / osnovica * 100, 2)), mpc - porez, porez, mpc, 0)
+                Next
+                Dim pogled As New DataSet("KalkMP")
+                pogled.Tables.Add(t)
+                Return New Dictionary(Of String, Object) From {{"", pogled}, {"sMessage", ""}}
             Case "Fakture_OP_Kreiraj", "Fakture_OP_PopulateGrid", "Fakture_OP_Obrisi"
                 SyncLock _lock
                     Dim ds = Kept(firma, "OtplatniPlan", True)
@@ -103,5 +133,41 @@ Partial Public Class Store
         End Select
         Return Nothing
     End Function
+
+    ''' <summary>A calculation line's save with its retail calculation (table DTMP of what it sends): each retail warehouse's row
+    ''' is kept for the line (family KalkMP) and its prices become that warehouse's price list prices of the line's code.</summary>
+    Private Sub KalkMPCijene(firma As String, red As DataRow, ulaz As Dictionary(Of String, Object))
+        Dim mp = ulaz.Values.OfType(Of DataSet)().Select(Function(x) x.Tables("DTMP")).FirstOrDefault(Function(x) x IsNot Nothing)
+        If mp Is Nothing OrElse Not red.Table.Columns.Contains("RMS_SIFRA") Then Exit Sub
+        SyncLock _lock
+            Dim pamti = Kept(firma, "KalkMP", True)
+            If pamti.Tables.Count = 0 Then
+                Dim nova = mp.Clone()
+                nova.TableName = "tblKalkMP"
+                nova.Columns.Add("RMS_ID", GetType(Integer))
+                pamti.Tables.Add(nova)
+            End If
+            Dim cijene = Kept(firma, "SkladCijene_Stream", True)
+            For Each r As DataRow In mp.Rows
+                For Each star In pamti.Tables(0).Select("RMS_ID = " & CInt(red(0)) & " AND SKL_ID = " & CInt(r("SKL_ID")))
+                    pamti.Tables(0).Rows.Remove(star)
+                Next
+                Dim k = pamti.Tables(0).NewRow()
+                For Each c As DataColumn In mp.Columns
+                    k(c.ColumnName) = r(c)
+                Next
+                k("RMS_ID") = red(0)
+                pamti.Tables(0).Rows.Add(k)
+                If cijene.Tables.Count = 0 Then Continue For
+                Dim t = cijene.Tables(0)
+                Dim c2 = t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("SKC_SKLADISTE")) = Convert.ToString(r("SKL_ID")) AndAlso Convert.ToString(x("SKC_SIFRA")) = Convert.ToString(red("RMS_SIFRA")))
+                If c2 Is Nothing Then
+                    c2 = t.NewRow() : c2("SKC_SKLADISTE") = r("SKL_ID") : c2("SKC_SIFRA") = red("RMS_SIFRA") : t.Rows.Add(c2)
+                End If
+                c2("SKC_CIJENASA") = If(t.Columns("SKC_CIJENASA").DataType Is GetType(String), CDec(r("KMP_MPC")).ToString(Globalization.CultureInfo.InvariantCulture), r("KMP_MPC"))
+                c2("SKC_CIJENABEZ") = If(t.Columns("SKC_CIJENABEZ").DataType Is GetType(String), CDec(r("KMP_VPC")).ToString(Globalization.CultureInfo.InvariantCulture), r("KMP_VPC"))
+            Next
+        End SyncLock
+    End Sub
 
 End Class

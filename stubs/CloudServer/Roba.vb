@@ -47,6 +47,7 @@ Partial Public Class Store
                     Dim postojeci = t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) CInt(r(kljuc)) = novo)
                     If postojeci IsNot Nothing Then t.Rows.Remove(postojeci)
                     t.Rows.Add(red)
+                    If op.Name = "SaveSta" Then KalkMPCijene(firma, red, ulaz) ' a line's retail calculation (Podforme.vb)
                     ' A transfer (kind 5) is kept on the receiving side too; the answer names that header/line (OTAC_ID:id).
                     If CInt(If(vrijednost("Tip"), If(vrijednost("TipStavke"), 0))) = 5 Then
                         Return Odgovor(op, New Dictionary(Of String, Object) From {{"newID", novo}, {"oldID", staro}, {"sOdgovor", "OTAC_ID:" & Prijem(ds, t, red, ulaz)}})

@@ -216,4 +216,109 @@ Public Class JobsPodformeTests
         End Try
     End Sub
 
+    ' An invoice's driver: a code that names no partner opens the drivers' list (partners of the drivers' kind), the driver
+    ' picked there fills the field, and the saved header keeps him (read back by a new screen).
+    <Fact>
+    Public Sub InvoiceDriverComesFromTheDriversListWhenTheCodeIsUnknown()
+        Fakture("Sifre")
+        Dim p = classPartneri.cachePartneri.NewRow
+        p("P_SIFRA") = "V1" : p("P_NAZIV") = "Vozac Marko" : p("P_TIP") = 256 : p("P_Aktivno") = 1
+        Dim cp As New classPartneri()
+        cp.SnimiAsync(True, p)
+        Assert.True(SacekajDok(Function()
+                                   classPartneri.QueuePartneri(1)
+                                   Return classPartneri.cachePartneri.Rows.Find("V1") IsNot Nothing
+                               End Function))
+        Dim staro = GL_PRO
+        GL_PRO = 1
+        Try
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim fak = CType(Fakture("Otvorena", f, f.rpVP, f.btnVPFakture), FaktureForm)
+                Klik(fak.btnNovoZaglavlje)
+                ZatvoriPoruke(Sub() Fakture("Unesi", fak.txtKupac, "K1"))
+                Fakture("Unesi", fak.txtKontoPar, "2110")
+                Fakture("Unesi", fak.txtObrJed, "1")
+                Dim ponudjeni As Integer = 0
+                UDijalogu(Of FaktureVozaci)(Sub() Fakture("Unesi", fak.txtVozac, "X9"),
+                                            Sub(d)
+                                                ponudjeni = d.GView.RowCount
+                                                Klik(d.btnPrenesi)
+                                            End Sub)
+                Assert.Equal(1, ponudjeni)
+                Assert.Equal("V1", fak.txtVozac.Text)
+                Assert.Equal("Vozac Marko", fak.lbnVozac.Text)
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(fak.btnSnimiZag)))
+                Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID)) > 0))
+                ZatvoriPoruke(Sub() fak.Close())
+            End Using
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim fak = CType(Fakture("Otvorena", f, f.rpVP, f.btnVPFakture), FaktureForm)
+                Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1))
+                Assert.Equal("V1", fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_VOZAC))
+                ZatvoriPoruke(Sub() fak.Close())
+            End Using
+        Finally
+            GL_PRO = staro
+        End Try
+    End Sub
+
+    ' A receipt line's retail calculation (the line's MPC label): without a code it does not open; for A1 (base its VPC
+    ' 10) it shows the retail warehouse 2 at its list price 2.00; a margin of 20 % gives 12 (the line's tax rate here is 0,
+    ' the company's stock decimals none), and the line's save sets that as warehouse 2's price of A1 (read back by the
+    ' program's price-list refresh).
+    <Fact>
+    Public Sub CalculationLinesRetailCalculationSetsTheRetailWarehousesPrice()
+        RobnoSjeme()
+        Dim staro = {GL_ROBNO, GL_PRO}
+        GL_ROBNO = 1 : GL_PRO = 1
+        Try
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim k = Otvori(Of KalkulacijeForm)(f, f.rpVP, f.btnVPKalkulacije)
+                RM("Ucitana", k)
+                Assert.True(SacekajDok(Function() k.GCZag.DataSource IsNot Nothing))
+                Klik(k.btnNovoZaglavlje)
+                RM("Unesi", k.txtDobavljac, "D1")
+                RM("Unesi", k.txtKontoPar, "4320")
+                RM("Unesi", k.txtKontoUlazniPDV, "2700")
+                RM("Unesi", k.txtFakturaDobav, "F-18")
+                k.txtBroj.Text = "1"
+                k.deDatumFaktura.EditValue = Today
+                k.ceNetoFaktVrijednostEUR.EditValue = 117D
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(k.btnSnimiZag)))
+                Assert.True(SacekajDok(Function() k.GVZag.RowCount = 1 AndAlso CInt(k.GVZag.GetFocusedRowCellValue(k.colRMZ_ID)) > 0))
+                ZatvoriPoruke(Sub() Klik(k.btnNovaStavka))
+                Dim mpc As Action = Sub() GetType(KalkulacijeForm).GetMethod("lblMPC_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(k, New Object() {k.layMPC, EventArgs.Empty})
+                mpc()
+                RM("Unesi", k.txtSifraA, "A1")
+                For Each p In {Tuple.Create(CObj(k.ceKolicinaA), 10D), Tuple.Create(CObj(k.ceFCA), 8D), Tuple.Create(CObj(k.ceVPCA), 10D)}
+                    Dim polje As Object = p.Item1
+                    polje.EditValue = p.Item2
+                    RM("Unesi", polje, CStr(p.Item2))
+                Next
+                Dim prije As Decimal = 0
+                UDijalogu(Of KalkMPForm)(mpc, Sub(d)
+                                                  prije = CDec(d.GView.GetRowCellValue(0, d.colKMP_MPC))
+                                                  d.GView.FocusedRowHandle = 0
+                                                  d.GView.SetRowCellValue(0, d.colKMP_MAR_POSTO, 20D)
+                                                  Klik(d.btnSnimi)
+                                              End Sub)
+                Assert.Equal(2D, prije)
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(k.btnSnimiSta)))
+                Assert.True(SacekajDok(Function() k.GVSta.RowCount = 1 AndAlso CInt(k.GVSta.GetRowCellValue(0, "RMS_ID")) > 0))
+                ZatvoriPoruke(Sub() Klik(k.btnOtkaziSta))
+                Sacekaj(10)
+                ZatvoriPoruke(Sub() k.Close())
+            End Using
+            Dim cijena = Function(kol As String) classCjenovnik.cacheSkladCijene.Select("SKC_SKLADISTE = 2 AND SKC_SIFRA = 'A1'").Select(Function(r) CDec(r(kol))).FirstOrDefault()
+            classCjenovnik.QueueSkladCijene_Stream(1)
+            Assert.True(SacekajDok(Function() cijena("SKC_CIJENASA") = 12D))
+            Assert.Equal(12D, cijena("SKC_CIJENABEZ"))
+        Finally
+            GL_ROBNO = staro(0) : GL_PRO = staro(1)
+        End Try
+    End Sub
+
 End Class
