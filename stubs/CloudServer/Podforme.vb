@@ -4,7 +4,8 @@
 ' _Obrisi): the number of instalments from the first date monthly, equal parts of the total (or of the amount without
 ' tax, the tax all in the first instalment), the last taking the rounding; nothing is marked paid. A calculation's price
 ' check (KontrolaCijena_PopulateGrid): its lines' prices against the warehouse's price list. A wholesale line's retail
-' calculation (KalkMP_Grid, and the DTMP table its save sends): per retail warehouse, kept for the line and set as its prices.
+' calculation (KalkMP_Grid, and the DTMP table its save sends; KalkMP_Grid_Svi/_Snimi_Svi for several lines): per retail
+' warehouse, kept for the line and set as its prices.
 Partial Public Class Store
 
     ''' <summary>The answer of one of the operations above, or Nothing for any other operation.</summary>
@@ -94,6 +95,53 @@ Partial Public Class Store
                 Dim pogled As New DataSet("KalkMP")
                 pogled.Tables.Add(t)
                 Return New Dictionary(Of String, Object) From {{"", pogled}, {"sMessage", ""}}
+            Case "KalkMP_Grid_Svi", "KalkMP_Snimi_Svi"
+                ' The retail calculation of a calculation's lines (those of the codes sent, 'A1','A2'; all when none): a row per
+                ' line and retail warehouse, on the line's VPC (VrstaOsnovice 0) or NC (1), as KalkMP_Grid; its save keeps each row.
+                If op.Name = "KalkMP_Snimi_Svi" Then
+                    For Each r As DataRow In CType(ulaz("DS"), DataSet).Tables(0).Rows
+                        KalkMPRed(firma, CInt(r("RMS_ID")), Convert.ToString(r("RMS_SIFRA")), CInt(r("KMP_SKLADISTE")), r)
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", Nothing}, {"sMessage", ""}}
+                End If
+                Dim t As New DataTable("KalkMP")
+                t.Columns.Add("RMS_ID", GetType(Integer)) : t.Columns.Add("KMP_SKLADISTE", GetType(Integer)) : t.Columns.Add("SKL_NAZIV") : t.Columns.Add("RMS_SIFRA") : t.Columns.Add("ART_NAZIV")
+                For Each k In {"KMP_OSNOVICA", "KMP_ZAV_POSTO", "KMP_MAR_POSTO", "KMP_VPC", "KMP_POREZ", "KMP_MPC", "SKC_CIJENASA"}
+                    t.Columns.Add(k, GetType(Decimal))
+                Next
+                t.Columns.Add("FFLAG", GetType(Integer))
+                Dim niz = Convert.ToString(ulaz("NizArtikala")).Split(","c).Select(Function(x) x.Trim().Trim("'"c)).Where(Function(x) x <> "").ToList()
+                Dim artikli = Redovi(Kept(firma, "Artikli", False))
+                Dim tarife = Redovi(Kept(firma, "Tarife", False))
+                Dim cijene = Redovi(Kept(firma, "SkladCijene_Stream", False))
+                Dim pamti = Kept(firma, "KalkMP", False)
+                Dim broj = Function(r As DataRow, k As String) If(r Is Nothing OrElse Not r.Table.Columns.Contains(k) OrElse IsDBNull(r(k)), 0D, CDec(Val(Convert.ToString(r(k)).Replace(",", "."))))
+                SyncLock _lock
+                    Dim ds = Kept(firma, "Robno", True)
+                    For Each s In RobnaTabela(ds, "tblRMSta").Select("RMZ_ID = " & CInt(ulaz("ZagID")))
+                        Dim sifra = Convert.ToString(s("RMS_SIFRA"))
+                        If niz.Count > 0 AndAlso Not niz.Contains(sifra) Then Continue For
+                        Dim a = artikli.FirstOrDefault(Function(x) Convert.ToString(x("ART_SIFRA")) = sifra)
+                        Dim tar = tarife.FirstOrDefault(Function(x) a IsNot Nothing AndAlso Convert.ToString(x("TAR_BROJ")) = Convert.ToString(a("ART_TARIFA")))
+                        Dim posto = broj(tar, "TAR_POSTO")
+                        Dim osnovica = broj(s, If(CInt(ulaz("VrstaOsnovice")) = 1, "RMS_NC", "RMS_VPC"))
+                        For Each sk In Redovi(Kept(firma, "Sklad", False)).Where(Function(x) Convert.ToString(x("SKL_VRSTA_SKLADISTA")) = "2")
+                            Dim id = CInt(sk("SKL_ID"))
+                            Dim c = cijene.FirstOrDefault(Function(x) Convert.ToString(x("SKC_SKLADISTE")) = CStr(id) AndAlso Convert.ToString(x("SKC_SIFRA")) = sifra)
+                            Dim bio = If(pamti Is Nothing OrElse pamti.Tables.Count = 0, Nothing, pamti.Tables(0).Select("RMS_ID = " & CInt(s(0)) & " AND SKL_ID = " & id).FirstOrDefault())
+                            If bio IsNot Nothing Then
+                                t.Rows.Add(s(0), id, sk("SKL_NAZIV"), sifra, If(a Is Nothing, "", a("ART_NAZIV")), bio("KMP_OSNOVICA"), bio("KMP_ZAV_POSTO"), bio("KMP_MAR_POSTO"), bio("KMP_VPC"), bio("KMP_POREZ"), bio("KMP_MPC"), broj(c, "SKC_CIJENASA"), 0)
+                                Continue For
+                            End If
+                            Dim mpc = broj(c, "SKC_CIJENASA")
+                            Dim porez = Math.Round(mpc * posto / (posto + 100), 10)
+                            t.Rows.Add(s(0), id, sk("SKL_NAZIV"), sifra, If(a Is Nothing, "", a("ART_NAZIV")), osnovica, 0D, If(osnovica = 0, 0D, Math.Round((mpc - porez - osnovica) / osnovica * 100, 2)), mpc - porez, porez, mpc, mpc, 0)
+                        Next
+                    Next
+                End SyncLock
+                Dim pogled As New DataSet("KalkMP")
+                pogled.Tables.Add(t)
+                Return New Dictionary(Of String, Object) From {{"", pogled}, {"sMessage", ""}}
             Case "Fakture_OP_Kreiraj", "Fakture_OP_PopulateGrid", "Fakture_OP_Obrisi"
                 SyncLock _lock
                     Dim ds = Kept(firma, "OtplatniPlan", True)
@@ -139,34 +187,40 @@ Partial Public Class Store
     Private Sub KalkMPCijene(firma As String, red As DataRow, ulaz As Dictionary(Of String, Object))
         Dim mp = ulaz.Values.OfType(Of DataSet)().Select(Function(x) x.Tables("DTMP")).FirstOrDefault(Function(x) x IsNot Nothing)
         If mp Is Nothing OrElse Not red.Table.Columns.Contains("RMS_SIFRA") Then Exit Sub
+        For Each r As DataRow In mp.Rows
+            KalkMPRed(firma, CInt(red(0)), Convert.ToString(red("RMS_SIFRA")), CInt(r("SKL_ID")), r)
+        Next
+    End Sub
+
+    ''' <summary>One retail warehouse's row of a line's retail calculation: kept for the line, its prices set in the warehouse's price list.</summary>
+    Private Sub KalkMPRed(firma As String, rmsId As Integer, sifra As String, skladiste As Integer, r As DataRow)
         SyncLock _lock
             Dim pamti = Kept(firma, "KalkMP", True)
             If pamti.Tables.Count = 0 Then
-                Dim nova = mp.Clone()
-                nova.TableName = "tblKalkMP"
-                nova.Columns.Add("RMS_ID", GetType(Integer))
-                pamti.Tables.Add(nova)
+                Dim nova = pamti.Tables.Add("tblKalkMP")
+                nova.Columns.Add("RMS_ID", GetType(Integer)) : nova.Columns.Add("SKL_ID", GetType(Integer))
+                For Each k In {"KMP_OSNOVICA", "KMP_ZAV_POSTO", "KMP_MAR_POSTO", "KMP_VPC", "KMP_POREZ", "KMP_MPC"}
+                    nova.Columns.Add(k, GetType(Decimal))
+                Next
             End If
-            Dim cijene = Kept(firma, "SkladCijene_Stream", True)
-            For Each r As DataRow In mp.Rows
-                For Each star In pamti.Tables(0).Select("RMS_ID = " & CInt(red(0)) & " AND SKL_ID = " & CInt(r("SKL_ID")))
-                    pamti.Tables(0).Rows.Remove(star)
-                Next
-                Dim k = pamti.Tables(0).NewRow()
-                For Each c As DataColumn In mp.Columns
-                    k(c.ColumnName) = r(c)
-                Next
-                k("RMS_ID") = red(0)
-                pamti.Tables(0).Rows.Add(k)
-                If cijene.Tables.Count = 0 Then Continue For
-                Dim t = cijene.Tables(0)
-                Dim c2 = t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("SKC_SKLADISTE")) = Convert.ToString(r("SKL_ID")) AndAlso Convert.ToString(x("SKC_SIFRA")) = Convert.ToString(red("RMS_SIFRA")))
-                If c2 Is Nothing Then
-                    c2 = t.NewRow() : c2("SKC_SKLADISTE") = r("SKL_ID") : c2("SKC_SIFRA") = red("RMS_SIFRA") : t.Rows.Add(c2)
-                End If
-                c2("SKC_CIJENASA") = If(t.Columns("SKC_CIJENASA").DataType Is GetType(String), CDec(r("KMP_MPC")).ToString(Globalization.CultureInfo.InvariantCulture), r("KMP_MPC"))
-                c2("SKC_CIJENABEZ") = If(t.Columns("SKC_CIJENABEZ").DataType Is GetType(String), CDec(r("KMP_VPC")).ToString(Globalization.CultureInfo.InvariantCulture), r("KMP_VPC"))
+            For Each star In pamti.Tables(0).Select("RMS_ID = " & rmsId & " AND SKL_ID = " & skladiste)
+                pamti.Tables(0).Rows.Remove(star)
             Next
+            Dim k2 = pamti.Tables(0).NewRow()
+            k2("RMS_ID") = rmsId : k2("SKL_ID") = skladiste
+            For Each k In {"KMP_OSNOVICA", "KMP_ZAV_POSTO", "KMP_MAR_POSTO", "KMP_VPC", "KMP_POREZ", "KMP_MPC"}
+                k2(k) = r(k)
+            Next
+            pamti.Tables(0).Rows.Add(k2)
+            Dim cijene = Kept(firma, "SkladCijene_Stream", True)
+            If cijene.Tables.Count = 0 Then Exit Sub
+            Dim t = cijene.Tables(0)
+            Dim c2 = t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("SKC_SKLADISTE")) = CStr(skladiste) AndAlso Convert.ToString(x("SKC_SIFRA")) = sifra)
+            If c2 Is Nothing Then
+                c2 = t.NewRow() : c2("SKC_SKLADISTE") = skladiste : c2("SKC_SIFRA") = sifra : t.Rows.Add(c2)
+            End If
+            c2("SKC_CIJENASA") = If(t.Columns("SKC_CIJENASA").DataType Is GetType(String), CDec(r("KMP_MPC")).ToString(Globalization.CultureInfo.InvariantCulture), r("KMP_MPC"))
+            c2("SKC_CIJENABEZ") = If(t.Columns("SKC_CIJENABEZ").DataType Is GetType(String), CDec(r("KMP_VPC")).ToString(Globalization.CultureInfo.InvariantCulture), r("KMP_VPC"))
         End SyncLock
     End Sub
 

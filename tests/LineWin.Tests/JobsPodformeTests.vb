@@ -160,7 +160,8 @@ Public Class JobsPodformeTests
 
     ' A calculation's price check (its ribbon item): a receipt in wholesale warehouse 1 with A1 at the list's selling price
     ' and A2 above it; the check shows each line's invoice price against the list's purchase price and its selling prices
-    ' against the list's, and its "changed VPC" filter keeps only A2.
+    ' against the list's, and its "changed VPC" filter keeps only A2, whose retail calculation (KalkMPSvi, its MP button)
+    ' at a 20 % margin gives 1.17 with tax (the company's stock decimals none: VPC 1) and becomes warehouse 2's price.
     <Fact>
     Public Sub CalculationsPriceCheckShowsItsLinesAgainstThePriceList()
         RobnoSjeme()
@@ -207,10 +208,21 @@ Public Class JobsPodformeTests
                 kc.chkVPCRazlicit.Checked = True
                 Assert.Equal(1, kc.gView.RowCount)
                 Assert.Equal("A2", kc.gView.GetRowCellValue(0, "RMS_SIFRA"))
+                ' The retail calculation of the lines left (A2, base its VPC 0.90, tariff 17 %): warehouse 2 at a margin of 20 %.
+                Klik(kc.cmdMP)
+                Dim svi = f.MdiChildren.OfType(Of KalkMPSvi)().Single()
+                RM("Ucitana", svi)
+                Assert.True(SacekajDok(Function() svi.GView.RowCount = 1))
+                svi.GView.FocusedRowHandle = 0
+                svi.GView.SetRowCellValue(0, svi.colKMP_MAR_POSTO, 20D)
+                Assert.Equal(1.17D, CDec(svi.GView.GetRowCellValue(0, svi.colKMP_MPC)))
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(svi.btnSnimi)))
                 kc.Close()
                 Sacekaj(10)
                 ZatvoriPoruke(Sub() k.Close())
             End Using
+            classCjenovnik.QueueSkladCijene_Stream(1)
+            Assert.True(SacekajDok(Function() classCjenovnik.cacheSkladCijene.Select("SKC_SKLADISTE = 2 AND SKC_SIFRA = 'A2' AND SKC_CIJENASA = 1.17").Length = 1))
         Finally
             GL_ROBNO = staro(0) : GL_PRO = staro(1)
         End Try
