@@ -4,8 +4,8 @@ Imports System.Windows.Forms
 Imports LineWin
 
 ' The sub-dialogs that the documents' screens open from their own buttons and menus (issue 20): each host screen is
-' opened from its ribbon item, the dialog from the host, and what the dialog did is read back on the host. The
-' documents' seeds, code lists and the invoice screen's helpers are JobsFaktureTests' own (called, not copied).
+' opened from its ribbon item, the dialog from the host, and what the dialog did is read back on the host or in the
+' server's kept rows. The seeds, code lists and screen helpers are JobsFaktureTests' and JobsRMTests' own (called, not copied).
 Public Class JobsPodformeTests
     Implements IDisposable
 
@@ -66,9 +66,26 @@ Public Class JobsPodformeTests
         Return CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID))
     End Function
 
+    ''' <summary>The calculations' screen of the VP page with a new receipt from supplier D1 saved (as JobsRMTests makes it).</summary>
+    Private Shared Function NovaKalkulacija(ByVal f As MainForm) As KalkulacijeForm
+        Dim k = Otvori(Of KalkulacijeForm)(f, f.rpVP, f.btnVPKalkulacije)
+        RM("Ucitana", k)
+        Assert.True(SacekajDok(Function() k.GCZag.DataSource IsNot Nothing))
+        Klik(k.btnNovoZaglavlje)
+        RM("Unesi", k.txtDobavljac, "D1")
+        RM("Unesi", k.txtKontoPar, "4320")
+        RM("Unesi", k.txtKontoUlazniPDV, "2700")
+        RM("Unesi", k.txtFakturaDobav, "F-17")
+        k.txtBroj.Text = "1"
+        k.deDatumFaktura.EditValue = Today
+        k.ceNetoFaktVrijednostEUR.EditValue = 117D
+        Assert.Equal(0, ZatvoriPoruke(Sub() Klik(k.btnSnimiZag)))
+        Assert.True(SacekajDok(Function() k.GVZag.RowCount = 1 AndAlso CInt(k.GVZag.GetFocusedRowCellValue(k.colRMZ_ID)) > 0))
+        Return k
+    End Function
+
     ' An invoice's lines added several at once, then its instalment plan. The invoice list's "add several lines" opens the
-    ' warehouse's price list; the two codes given a quantity come as two lines of
-    ' the invoice at their price list's prices. The plan of the reopened invoice (its total 40.95) refuses a count of
+    ' warehouse's price list; the two codes given a quantity come as two lines of the invoice at their price list's prices. The plan of the reopened invoice (its total 40.95) refuses a count of
     ' instalments that is no number, then makes three monthly instalments of the total.
     <Fact>
     Public Sub InvoiceTakesSeveralLinesAtOnceAndItsInstalmentPlan()
@@ -170,19 +187,7 @@ Public Class JobsPodformeTests
         Try
             Using f As New MainForm
                 Dim h = f.Handle
-                Dim k = Otvori(Of KalkulacijeForm)(f, f.rpVP, f.btnVPKalkulacije)
-                RM("Ucitana", k)
-                Assert.True(SacekajDok(Function() k.GCZag.DataSource IsNot Nothing))
-                Klik(k.btnNovoZaglavlje)
-                RM("Unesi", k.txtDobavljac, "D1")
-                RM("Unesi", k.txtKontoPar, "4320")
-                RM("Unesi", k.txtKontoUlazniPDV, "2700")
-                RM("Unesi", k.txtFakturaDobav, "F-17")
-                k.txtBroj.Text = "1"
-                k.deDatumFaktura.EditValue = Today
-                k.ceNetoFaktVrijednostEUR.EditValue = 117D
-                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(k.btnSnimiZag)))
-                Assert.True(SacekajDok(Function() k.GVZag.RowCount = 1 AndAlso CInt(k.GVZag.GetFocusedRowCellValue(k.colRMZ_ID)) > 0))
+                Dim k = NovaKalkulacija(f)
                 ' No lines yet: the check has nothing to show and does not open.
                 KlikBar(k.btnKontrolaCijena)
                 Assert.Empty(f.MdiChildren.OfType(Of RMKontrolaCijenaForm)())
@@ -288,19 +293,7 @@ Public Class JobsPodformeTests
         Try
             Using f As New MainForm
                 Dim h = f.Handle
-                Dim k = Otvori(Of KalkulacijeForm)(f, f.rpVP, f.btnVPKalkulacije)
-                RM("Ucitana", k)
-                Assert.True(SacekajDok(Function() k.GCZag.DataSource IsNot Nothing))
-                Klik(k.btnNovoZaglavlje)
-                RM("Unesi", k.txtDobavljac, "D1")
-                RM("Unesi", k.txtKontoPar, "4320")
-                RM("Unesi", k.txtKontoUlazniPDV, "2700")
-                RM("Unesi", k.txtFakturaDobav, "F-18")
-                k.txtBroj.Text = "1"
-                k.deDatumFaktura.EditValue = Today
-                k.ceNetoFaktVrijednostEUR.EditValue = 117D
-                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(k.btnSnimiZag)))
-                Assert.True(SacekajDok(Function() k.GVZag.RowCount = 1 AndAlso CInt(k.GVZag.GetFocusedRowCellValue(k.colRMZ_ID)) > 0))
+                Dim k = NovaKalkulacija(f)
                 ZatvoriPoruke(Sub() Klik(k.btnNovaStavka))
                 Dim mpc As Action = Sub() GetType(KalkulacijeForm).GetMethod("lblMPC_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(k, New Object() {k.layMPC, EventArgs.Empty})
                 mpc()
