@@ -47,6 +47,7 @@ Partial Public Class Store
                     Dim postojeci = t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) CInt(r(kljuc)) = novo)
                     If postojeci IsNot Nothing Then t.Rows.Remove(postojeci)
                     t.Rows.Add(red)
+                    If op.Name = "SaveSta" Then KalkMPCijene(firma, red, ulaz) ' a line's retail calculation (Podforme.vb)
                     ' A transfer (kind 5) is kept on the receiving side too; the answer names that header/line (OTAC_ID:id).
                     If CInt(If(vrijednost("Tip"), If(vrijednost("TipStavke"), 0))) = 5 Then
                         Return Odgovor(op, New Dictionary(Of String, Object) From {{"newID", novo}, {"oldID", staro}, {"sOdgovor", "OTAC_ID:" & Prijem(ds, t, red, ulaz)}})
@@ -108,6 +109,15 @@ Partial Public Class Store
                 kopija.Columns.Add("RMZ_SKLADISTE2", GetType(Integer)) : kopija.Columns.Add("SkladisteNaziv2") : kopija.Columns.Add("RMZ_TKM2") : kopija.Columns.Add("X", GetType(Integer))
                 For Each r As DataRow In kopija.Rows
                     r("RMZ_SKLADISTE2") = r("RMZ_ISPORUKA_BROJ") : r("RMZ_TKM2") = r("RMZ_TKM") : r("X") = 0
+                Next
+            End If
+            ' An invoice's list gives its amounts without and with tax (VPV, MPV): the sums of its lines.
+            If op.Name = "PopulateGridFaktZagByte" AndAlso Not kopija.Columns.Contains("MPV") Then
+                kopija.Columns.Add("VPV", GetType(Decimal)) : kopija.Columns.Add("MPV", GetType(Decimal))
+                Dim stavke = RobnaTabela(ds, "tblRMSta")
+                For Each r As DataRow In kopija.Rows
+                    Dim svoje = stavke.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("RMZ_ID")) = Convert.ToString(r(0)))
+                    r("VPV") = svoje.Sum(Function(x) If(IsDBNull(x("RMS_IZLAZVPV")), 0D, CDec(x("RMS_IZLAZVPV")))) : r("MPV") = svoje.Sum(Function(x) If(IsDBNull(x("RMS_IZLAZMPV")), 0D, CDec(x("RMS_IZLAZMPV"))))
                 Next
             End If
             ' A transfer's lines name the receiving side's prices (of its incoming line, RMS_OTACID).
