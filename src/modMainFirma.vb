@@ -130,6 +130,8 @@ Partial Module modMain
                 End Try
             Next
             mFirma = f
+            ' The decimals of prices, quantities and cost prices that the screens and prints round to (gZ, gK, gNC).
+            gZ = f.GZCijene : gK = f.GKolicina : gNC = f.GNabCijena
         Catch ex As Exception
             GlobalServiceMessage("OsvjeziMojaFirma", ex.ToString)
         End Try

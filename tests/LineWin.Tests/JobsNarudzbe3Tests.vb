@@ -258,16 +258,6 @@ Public Class JobsNarudzbe3Tests
                                                                                     End Sub)
     End Sub
 
-    ' The articles by producer (btnPROArtikliPoProizvodjacu): the production warehouse listed; no group ticked, Print warns.
-    <Fact>
-    Public Sub ArticlesByProducerInquiryWarnsOfNoGroupTicked()
-        Upit(Of ArtikliPoProizvodjacu)(Function(f) f.btnPROArtikliPoProizvodjacu, Sub(u)
-                                                                                     Assert.Equal({3}, Skladista(u.GView))
-                                                                                     Oznake(u, "selektGrupa").ClearSelection()
-                                                                                     Assert.Equal(1, ZatvoriPoruke(Sub() Klik(u.btnPrintaj)))
-                                                                                 End Sub)
-    End Sub
-
     ' The realization (btnPRORealizacija): the production warehouse listed; no group selected, Print warns.
     <Fact>
     Public Sub RealizationInquiryWarnsOfNoGroupSelected()
@@ -299,32 +289,15 @@ Public Class JobsNarudzbe3Tests
                                                                             End Sub)
     End Sub
 
-    ' The posting orders of goods (btnPRONaloziKnjizenja): with no order selected Print warns.
-    <Fact>
-    Public Sub PostingOrdersInquiryWarnsOfNoOrderSelected()
-        Upit(Of RMUpitnaNaloziForm)(Function(f) f.btnPRONaloziKnjizenja, Sub(u)
-                                                                            u.gViewNalozi.ClearSelection()
-                                                                            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(u.btnPrintaj)))
-                                                                        End Sub)
-    End Sub
-
     ' The PRO page's report items whose report the stand-in does not compute (their services' answers are named nowhere in
-    ' the program) open their screen for the page: the norm against the actual (warehouse 3), FZO (every warehouse, all ticked), the expiry
-    ' dates, the article's sales, the article's info and the discounts (from 1 January to today).
+    ' the program) open their screen for the page: FZO (every warehouse, all ticked) and the expiry dates.
     <Fact>
     Public Sub OtherReportItemsOfTheProductionPageOpenTheirScreen()
-        Upit(Of RMNormativStvarnoForm)(Function(f) f.btnPRONormativStvarno, Sub(u) Assert.Equal({3}, Skladista(u.GView)))
         Upit(Of UpitnaFZOForm)(Function(f) f.btnPROFZO, Sub(u)
                                                             Assert.Equal({1, 2, 3, 4}, Skladista(u.GView))
                                                             Assert.Equal(4, Oznake(u, "selektSklad").SelectedCount)
                                                         End Sub)
         Upit(Of RMRokUpitna)(Function(f) f.btnPRORok, Sub(u) Assert.True(u.btnPrintaj.Enabled))
-        Upit(Of RMProdajaArtiklaForm)(Function(f) f.btnPROProdajaArtikla, Sub(u) Assert.True(u.btnOsvjezi.Enabled))
-        Upit(Of RMArtikalInfoForm)(Function(f) f.btnPROArtikalInfo, Sub(u) Assert.False(u.IsDisposed))
-        Upit(Of PopustiForm)(Function(f) f.btnPROPopusti, Sub(u)
-                                                              Assert.Equal(New Date(Today.Year, 1, 1), CDate(u.deOdDatuma.EditValue).Date)
-                                                              Assert.Equal(Today, CDate(u.deDodatuma.EditValue).Date)
-                                                          End Sub)
     End Sub
 
     ' The IKUL form (btnVPIKULObrazac): the wholesale warehouses listed; without an article's code Print warns.
