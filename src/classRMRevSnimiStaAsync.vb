@@ -45,7 +45,12 @@ Public Class classRMRevSnimiStaAsync
             poruka = ex.Message
             GlobalServiceMessage(Me.GetType().Name & "-SnimiSta", ex.ToString)
         End Try
-        _clientApp.Invoke(New CallClientSync(AddressOf _clientApp.SnimiStaEnd), New Object() {oldID, newID, poruka})
+        ' A screen closed before the answer came hears nothing.
+        If _clientApp.IsDisposed Then Exit Sub
+        Try
+            _clientApp.Invoke(New CallClientSync(AddressOf _clientApp.SnimiStaEnd), New Object() {oldID, newID, poruka})
+        Catch ex As Exception When TypeOf ex Is ObjectDisposedException OrElse TypeOf ex Is InvalidOperationException
+        End Try
     End Sub
 
 End Class

@@ -337,10 +337,10 @@ Public Class classRMSnimiStaAsync
             btOldID = CType(e.Result.oldID, Integer)
         End If
 
-        ' Invoke runs SnimiStaEnd on the form's UI thread and blocks until it returns. The form
-        ' must therefore still exist, and the client is closed only after the form has handled the
-        ' result. Arguments follow CallClientSync: old ID, new ID, message.
-        _clientApp.Invoke(_callClient, New Object() {btOldID, btNEW, s})
+        ' Invoke runs SnimiStaEnd on the form's UI thread and blocks until it returns; the client is
+        ' closed only after the form has handled the result. Arguments follow CallClientSync: old ID,
+        ' new ID, message.
+        Javi(btOldID, btNEW, s)
         Try
             ' If Close fails, the channel is aborted so it is not left open.
             wsvc.Close()
@@ -373,7 +373,7 @@ Public Class classRMSnimiStaAsync
             btOldID = CType(e.Result.oldID, Integer)
         End If
 
-        _clientApp.Invoke(_callClient, New Object() {btOldID, btNEW, s})
+        Javi(btOldID, btNEW, s)
         Try
             wsvc.Close()
         Catch ex As Exception
@@ -382,6 +382,19 @@ Public Class classRMSnimiStaAsync
         End Try
         Threading.Thread.Sleep(1)
 
+    End Sub
+
+    ''' <summary>
+    ''' Hands the answer to the form's SnimiStaEnd. A form closed before the answer came hears nothing (an Invoke on
+    ''' it threw on the pool thread and ended the program).
+    ''' </summary>
+    Private Sub Javi(ByVal oldID As Integer, ByVal newID As Integer, ByVal poruka As String)
+        If _clientApp.IsDisposed Then Exit Sub
+        Try
+            _clientApp.Invoke(_callClient, New Object() {oldID, newID, poruka})
+        Catch ex As Exception When TypeOf ex Is ObjectDisposedException OrElse TypeOf ex Is InvalidOperationException
+            ' closed while the answer was handed on
+        End Try
     End Sub
 
     Public Property pomocniDS As DataSet
