@@ -1,0 +1,196 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports LineWin
+
+' The sub-dialogs reached only from other screens (issue 20), third part: the payment orders' (VirmaniForm) and the admin
+' manager's (AdminManagerForm). The host is opened from its ribbon item, the dialog from the host's own control, and what
+' the dialog did is read back on the host, in the registry or through the program's own reload from the stand-in server.
+Public Class JobsPodforme3Tests
+    Implements IDisposable
+
+    Private ReadOnly server As CloudServer.Server
+    Private ReadOnly glavne As New List(Of MainForm)
+
+    Public Sub New()
+        Prijavi()
+        server = StandInServer()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In glavne
+            CType(GetType(MainForm).GetField("cOnLineOffLine", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), classOnlineChack)?.ZaustaviTajmer()
+        Next
+        server.Stop()
+    End Sub
+
+    Private Function Glavna() As MainForm
+        gAutoLoginKorisnik = "admin"
+        gAutoLoginPassword = "admin123"
+        Dim f As New MainForm
+        glavne.Add(f)
+        ZatvoriPoruke(Sub() f.Show())
+        Sacekaj(10)
+        Return f
+    End Function
+
+    ''' <summary>Runs the call that shows a modal dialog of type T and does the work on it once it is open.</summary>
+    Private Shared Sub UDijalogu(Of T As Form)(ByVal poziv As Action, ByVal rad As Action(Of T))
+        Using tm As New Timer With {.Interval = 100}
+            AddHandler tm.Tick, Sub()
+                                    Dim d = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
+                                    If d Is Nothing Then Exit Sub
+                                    tm.Stop()
+                                    rad(d)
+                                End Sub
+            tm.Start()
+            poziv()
+        End Using
+    End Sub
+
+    ''' <summary>Runs the call and closes each message box (a modal window not of type T) it opens; gives how many.</summary>
+    Private Shared Function ZatvoriOsim(Of T As Form)(ByVal poziv As Action) As Integer
+        Dim broj = 0
+        Dim bili As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
+        Using tm As New Timer With {.Interval = 100}
+            AddHandler tm.Tick, Sub()
+                                    Dim m = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal AndAlso Not TypeOf x Is T AndAlso Not bili.Contains(x))
+                                    If m Is Nothing Then Exit Sub
+                                    bili.Add(m) : m.Close() : broj += 1
+                                End Sub
+            tm.Start()
+            poziv()
+            tm.Stop()
+        End Using
+        Return broj
+    End Function
+
+    ''' <summary>The screen the ribbon command opens, as JobsSifTests finds the command (its page's groups).</summary>
+    Private Shared Function Otvori(Of T As Form)(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As T
+        Return CType(GetType(JobsSifTests).GetMethod("OtvoriSa", BindingFlags.NonPublic Or BindingFlags.Static).MakeGenericMethod(GetType(T)).Invoke(Nothing, {f, strana, komanda}), T)
+    End Function
+
+    ''' <summary>The payment orders' screen from the AL page with two new orders saved (as JobsSifTests makes them).</summary>
+    Private Function Virmani(ByVal f As MainForm) As VirmaniForm
+        Dim v = Otvori(Of VirmaniForm)(f, f.rpALATI, f.ALVirmani)
+        For Each par In {({"Dobavljac d.o.o.", "150.50"}), ({"Elektroprivreda", "75"})}
+            Klik(v.btnNovi)
+            v.txtVI_UPLATIO.Text = "Kupac d.o.o."
+            v.txtVI_PRIM.Text = par(0)
+            v.ceVI_KM.EditValue = Decimal.Parse(par(1), Globalization.CultureInfo.InvariantCulture)
+            Klik(v.btnIzmjeni)
+        Next
+        Assert.Equal(2, v.GView.RowCount)
+        Return v
+    End Function
+
+    Private Shared Function Oznake(ByVal v As VirmaniForm) As GridCheckMarkSelection
+        Return CType(GetType(VirmaniForm).GetField("selektiranO", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(v), GridCheckMarkSelection)
+    End Function
+
+    Private Shared Function Kolona(ByVal v As VirmaniForm, ByVal ime As String) As List(Of String)
+        Return CType(v.GControl.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) Convert.ToString(r(ime))).ToList()
+    End Function
+
+    <Fact>
+    Public Sub VirmaniDatumWarnsWithoutChosenOrdersAndDatesTheChosenOnes()
+        Using f = Glavna()
+            Dim v = Virmani(f)
+            ' Nothing ticked: the program warns and opens no dialog.
+            Assert.Equal(1, ZatvoriPoruke(Sub() v.comboOpcije.SelectedIndex = 21))
+            v.comboOpcije.SelectedIndex = -1
+            Oznake(v).SelectRow(0, True) : Oznake(v).SelectRow(1, True)
+            Dim dan = New Date(2026, 3, 14)
+            UDijalogu(Of VirmaniDatumForm)(Sub() v.comboOpcije.SelectedIndex = 21,
+                                           Sub(d)
+                                               d.deDatum.EditValue = dan
+                                               Klik(d.btnSnimi)
+                                           End Sub)
+            Assert.Equal({dan, dan}, CType(v.GControl.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CDate(r("VI_DATUM")).Date))
+            Assert.Equal(0, Oznake(v).SelectedCount)
+            Klik(v.btnIzlaz)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub VirmaniPromjenaRacunaListsTheCompanysAccountsAndSetsTheChosenAsThePayers()
+        Dim rtf = GetFirma().RTF
+        Try
+            Using f = Glavna()
+                GetFirma().RTF = "1610000000000001" & vbCrLf & "kratki 123" & vbCrLf & "1990000000000002"
+                Dim v = Virmani(f)
+                v.comboOpcije.SelectedIndex = 24
+                Dim p = Application.OpenForms.OfType(Of VirmaniPromjenaRacuna)().Single()
+                ' Only the lines of sixteen digits are the company's accounts.
+                Assert.Equal(2, p.GView.RowCount)
+                p.GView.FocusedRowHandle = 1
+                Assert.Equal("1990000000000002", p.txtBrojRacuna.Text)
+                ' No order ticked: the program warns and changes nothing.
+                Assert.Equal(1, ZatvoriPoruke(Sub() Klik(p.btnPromjeni)))
+                Assert.DoesNotContain("1990000000000002", Kolona(v, "VI_RAC1"))
+                v.comboOpcije.SelectedIndex = -1
+                Oznake(v).SelectRow(1, True)
+                Dim izabrani = CStr(v.GView.GetRowCellValue(1, v.colVI_VIRMANID))
+                v.comboOpcije.SelectedIndex = 24
+                p = Application.OpenForms.OfType(Of VirmaniPromjenaRacuna)().Single(Function(x) Not x.IsDisposed)
+                p.GView.FocusedRowHandle = 1
+                Klik(p.btnPromjeni)
+                Assert.True(p.IsDisposed)
+                Dim t = CType(v.GControl.DataSource, DataTable).Rows.Cast(Of DataRow)()
+                Assert.Equal("1990000000000002", Convert.ToString(t.Single(Function(r) Convert.ToString(r("VI_VIRMANID")) = izabrani)("VI_RAC1")))
+                Assert.Single(t.Where(Function(r) Convert.ToString(r("VI_RAC1")) = "1990000000000002"))
+                Klik(v.btnIzlaz)
+            End Using
+        Finally
+            GetFirma().RTF = rtf
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub VirmaniDOSKeepsThePrintersPortAndMarginsAndTakesLPT1ForAnEmptyPort()
+        Using f = Glavna()
+            Dim v = Otvori(Of VirmaniForm)(f, f.rpALATI, f.ALVirmani)
+            For Each port In {"", "COM2"}
+                GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(v.btnPrintajDOSPostavke, New Object() {Nothing})
+                Dim d = Application.OpenForms.OfType(Of VirmaniDOS)().Single()
+                d.txtPort.Text = port
+                d.seHeader.EditValue = 3S
+                d.seFooter.EditValue = 1S
+                Klik(d.btnPrihvati)
+                Assert.True(d.IsDisposed)
+                Using k = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\lorneTra\LineWin")
+                    Assert.Equal(If(port = "", "LPT1", port), CStr(k.GetValue("VirmaniDOS_Port")))
+                    Assert.Equal("3", CStr(k.GetValue("VirmaniDOS_Header")))
+                    Assert.Equal("1", CStr(k.GetValue("VirmaniDOS_Footer")))
+                End Using
+            Next
+            Klik(v.btnIzlaz)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SMTPSettingsWarnsOfAnEmptyBoxAndKeepsTheMailServerForTheCompany()
+        Using f = Glavna()
+            KlikniMeni(f, Nothing, f.OsnovniAdminManager)
+            Dim a = f.MdiChildren.OfType(Of AdminManagerForm)().Single()
+            a.txtSQL.Text = "ctrl+alt+f9"
+            Dim upozorenja = 0
+            UDijalogu(Of SMTPSettingsForm)(Sub() Klik(a.btnRun),
+                                           Sub(s)
+                                               s.txtSMTPHost.Text = "smtp.firma.ba" : s.txtSMTPPort.Text = "587"
+                                               s.txtSMTPUserName.Text = "racuni" : s.txtSMTPPassword.Text = ""
+                                               s.txtSMTPFrom.Text = "racuni@firma.ba"
+                                               upozorenja = ZatvoriOsim(Of SMTPSettingsForm)(Sub() Klik(s.btnSnimi))
+                                               Assert.False(s.IsDisposed)
+                                               s.txtSMTPPassword.Text = "tajna"
+                                               Klik(s.btnSnimi)
+                                           End Sub)
+            Assert.Equal(1, upozorenja)
+            LoadFirmaSettings()
+            Assert.Equal("smtp.firma.ba", FirmaSettings(FirmaSettingsEnum.SMTPHost.ToString).Value1)
+            Assert.Equal("587", FirmaSettings(FirmaSettingsEnum.SMTPPort.ToString).Value1)
+            Assert.Equal("racuni@firma.ba", FirmaSettings(FirmaSettingsEnum.SMTPFrom.ToString).Value1)
+            Klik(a.btnCancel)
+        End Using
+    End Sub
+
+End Class
