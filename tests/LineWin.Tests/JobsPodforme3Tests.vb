@@ -8,7 +8,7 @@ Imports LineWin
 Public Class JobsPodforme3Tests
     Implements IDisposable
 
-    Private ReadOnly server As CloudServer.Server
+    Private server As CloudServer.Server
     Private ReadOnly glavne As New List(Of MainForm)
 
     Public Sub New()
@@ -190,6 +190,53 @@ Public Class JobsPodforme3Tests
             Assert.Equal("587", FirmaSettings(FirmaSettingsEnum.SMTPPort.ToString).Value1)
             Assert.Equal("racuni@firma.ba", FirmaSettings(FirmaSettingsEnum.SMTPFrom.ToString).Value1)
             Klik(a.btnCancel)
+        End Using
+    End Sub
+
+    Private Shared Function Artikli(ByVal ime As String) As Object
+        Return GetType(JobsArtikliTests).GetMethod(ime, BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, Nothing)
+    End Function
+
+    <Fact>
+    Public Sub ArtikliGivesAnArticleANewCodeOnlyIfItDiffersAndReplacesATextInTheNames()
+        server.Stop()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, CStr(Artikli("Skladista")), IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+        Artikli("Tarife") : Artikli("Grupe")
+        Using f = Glavna()
+            classArtikal.QueueArtikli(1) : classSklad.QueueSklad(1) : classSklad.QueueSkladUserRights(1) : classCjenovnik.QueueSkladCijene_Stream(1)
+            Dim a = Otvori(Of ArtikliForm)(f, f.rpSIF, f.SIFArtikli)
+            For Each art In {({"A100", "Hljeb bijeli", 2}), ({"A200", "Secer bijeli", 2})}
+                Klik(a.btnNovi)
+                a.txtSifra.Text = art(0) : a.txtNaziv.Text = art(1) : a.txtJM.Text = "kom"
+                a.LookUpGrupa.EditValue = art(2) : a.LookUpTarifa.EditValue = "E"
+                Klik(a.btnPrintaj)
+                Assert.True(SacekajDok(Function() a.GControl.Visible))
+            Next
+            Assert.True(SacekajDok(Function() classArtikal.cacheArtikli.Rows.Contains("A100") AndAlso classArtikal.cacheArtikli.Rows.Contains("A200")))
+            a.GView.FocusedRowHandle = a.GView.LocateByValue(0, a.colART_SIFRA, "A100")
+            Klik(a.btnIzmjeni)
+            Dim upozorenja = 0
+            UDijalogu(Of PrijenosGrupeForm)(Sub() Klik(a.btnZamjeniSifru),
+                                            Sub(d)
+                                                ' The same code again is refused and the dialog stays.
+                                                d.txtSifra.Text = "A100"
+                                                upozorenja = ZatvoriOsim(Of PrijenosGrupeForm)(Sub() Klik(d.btnSnimi))
+                                                d.txtSifra.Text = "b100"
+                                                Klik(d.btnSnimi)
+                                            End Sub)
+            Assert.Equal(1, upozorenja)
+            Assert.Equal("B100", CStr(a.GView.GetRowCellValue(a.GView.LocateByValue(0, a.colART_NAZIV, "Hljeb bijeli"), a.colART_SIFRA)))
+            UDijalogu(Of PrijevodForm)(Sub() a.cboOpcije.EditValue = 15S,
+                                       Sub(d)
+                                           d.txtPrevediIz.Text = "bijeli" : d.txtPrevediU.Text = "crni"
+                                           Klik(d.btnSnimi)
+                                       End Sub)
+            Sacekaj()
+            classArtikal.QueueArtikli(1)
+            Assert.Equal({"Hljeb crni", "Secer crni"}, {"B100", "A200"}.Select(Function(x) CStr(classArtikal.cacheArtikli.Rows.Find(x)("ART_NAZIV"))))
+            Assert.Null(classArtikal.cacheArtikli.Rows.Find("A100"))
+            a.Close()
         End Using
     End Sub
 
