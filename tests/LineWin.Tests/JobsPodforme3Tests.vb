@@ -240,4 +240,40 @@ Public Class JobsPodforme3Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub EventLogReportCountsEachSessionsMinutesAndPostedOrdersByType()
+        Dim t As New DataTable("Log")
+        t.Columns.Add("LOG_ID", GetType(Integer)) : t.Columns.Add("LOG_DATUM_VRIJEME", GetType(Date))
+        t.Columns.Add("LOG_USERID", GetType(String)) : t.Columns.Add("LOG_EVENT", GetType(String))
+        For Each e In {({"admin", "8:00", "Prijava u Program"}), ({"admin", "8:10", "Proknjizen nalog Glavne Knjige: TR-0005"}),
+                       ({"admin", "8:20", "Proknjizen nalog Glavne Knjige: TR-0006"}), ({"admin", "8:30", "Proknjizen nalog Glavne Knjige: bez broja"}),
+                       ({"admin", "9:30", "Odjava iz Programa"}), ({"marko", "10:00", "Prijava u Program"}),
+                       ({"marko", "10:05", "Proknjizen nalog Glavne Knjige: UL-0001"}), ({"marko", "10:45", "Odjava iz Programa"})}
+            t.Rows.Add(t.Rows.Count + 1, Today.Add(TimeSpan.Parse(e(1))), e(0), e(2))
+        Next
+        server.Stop()
+        Dim mapa = IO.Path.Combine(IO.Path.GetTempPath(), "jobspodforme3_Log")
+        IO.Directory.CreateDirectory(IO.Path.Combine(mapa, gFirmaGUID))
+        Dim ds As New DataSet("LogPodaci")
+        ds.Tables.Add(t)
+        ds.WriteXml(IO.Path.Combine(mapa, gFirmaGUID, "Log.xml"), XmlWriteMode.WriteSchema)
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, mapa, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+        Using f = Glavna()
+            Dim l = Posao.Otvori(Of EventlogForm)(f, Nothing, f.OsnovniLog)
+            Assert.True(SacekajDok(Function() l.GView.RowCount = 8))
+            Klik(l.btnReport)
+            Dim r = f.MdiChildren.OfType(Of Izvještaj)().Single()
+            Klik(r.btnReport)
+            Dim izv = CType(r.GControl.DataSource, DataTable)
+            Assert.Equal({"admin", "marko"}, izv.Rows.Cast(Of DataRow)().Select(Function(x) CStr(x("Korisnik"))))
+            Assert.Equal({90, 45}, izv.Rows.Cast(Of DataRow)().Select(Function(x) CInt(x("Vrijeme"))))
+            ' The posting without a number after its type is not counted; a type counts from zero in each session.
+            Assert.Equal({2, 0}, izv.Rows.Cast(Of DataRow)().Select(Function(x) CInt(x("VN_TR"))))
+            Assert.Equal(1, CInt(izv.Rows(1)("VN_UL")))
+            r.Close()
+            Klik(l.btnIzlaz)
+        End Using
+    End Sub
+
 End Class
