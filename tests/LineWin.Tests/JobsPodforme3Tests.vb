@@ -276,4 +276,32 @@ Public Class JobsPodforme3Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub PomocniDokumentTakesACsvFilesCodesAndQuantitiesAsLinesOnceAFileIsNamed()
+        Dim csv = IO.Path.Combine(IO.Path.GetTempPath(), "pomdok3_" & Process.GetCurrentProcess().Id & ".csv")
+        ' A row without a code is left out.
+        IO.File.WriteAllText(csv, "A1;2" & vbCrLf & ";9" & vbCrLf & "A2;3" & vbCrLf, Text.Encoding.UTF8)
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim p = Posao.Otvori(Of PomocniDokumentiForm)(f, f.rpPRO, f.btnPROPomDok)
+            GetType(JobsProizvodnjaTests).GetMethod("Ucitana", BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, {p})
+            Assert.True(JobsProizvodnjaTests.Ucitan(p))
+            ZatvoriPoruke(Sub() Klik(p.btnNovoZaglavlje))
+            p.txtBroj.Text = "1" : p.txtNaslov.Text = "Popis iz CSV"
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(p.btnSnimiZag)))
+            Assert.True(SacekajDok(Function() p.GVZag.RowCount = 1 AndAlso CInt(p.GVZag.GetFocusedRowCellValue(p.colPZ_ID)) > 0))
+            GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(p.btnImportCSV, New Object() {Nothing})
+            Dim d = f.MdiChildren.OfType(Of RMImportCSV)().Single()
+            d.rgVrsta.EditValue = 0S : d.rgEncoding.EditValue = 0
+            ' No file named: a warning, nothing sent.
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(d.btnPrihvati)))
+            d.txtDatoteka.Text = csv
+            ZatvoriPoruke(Sub() Klik(d.btnPrihvati))
+            Assert.True(d.IsDisposed)
+            Assert.True(SacekajDok(Function() p.GVSta.RowCount = 2))
+            Assert.Equal({2D, 3D}, {"A1", "A2"}.Select(Function(x) CDec(p.GVSta.GetRowCellValue(p.GVSta.LocateByValue(0, p.colPS_SIFRA, x), p.colPS_KOLICINA))))
+            ZatvoriPoruke(Sub() p.Close())
+        End Using
+    End Sub
+
 End Class
