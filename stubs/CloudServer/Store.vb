@@ -160,6 +160,7 @@ Partial Public Class Store
         Dim zbirne = ZbirneNarudzbe(op, firma, ulaz) : If zbirne IsNot Nothing Then Return zbirne
         Dim izvjestaj2 = Izvjestaji2(op, firma, ulaz) : If izvjestaj2 IsNot Nothing Then Return izvjestaj2 ' The posted orders' lines and the articles' sales (Izvjestaji2.vb).
         Dim podforma = Podforme(op, firma, ulaz) : If podforma IsNot Nothing Then Return podforma ' the documents' sub-dialogs (Podforme.vb)
+        Dim podforma4 = Podforme4(op, firma, ulaz) : If podforma4 IsNot Nothing Then Return podforma4 ' sub-dialogs opened only from other screens (Podforme4.vb)
         ' The goods inquiries, worked out from the goods documents that Roba.vb keeps (Kartice.vb).
         Dim upit = RobniUpiti(op, firma, ulaz)
         If upit IsNot Nothing Then Return upit

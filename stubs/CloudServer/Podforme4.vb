@@ -1,0 +1,50 @@
+' Stand-in cloud server: the answers of sub-dialogs opened only from other screens, worked out from the kept rows.
+' The hotel journal's "stays > invoices" link (HotelFakturePovezi): the property's kept stays (family "Posjete") with the
+' invoice they are linked to (FP_PopulateGridDnevnik), the hotel warehouse's kept invoices (Roba.vb's headers,
+' FP_PopulateGridFakture), and the link (FP_Povezi: the invoice's id kept on the stay as POSS_FAKTURA_ID).
+Partial Public Class Store
+
+    ''' <summary>The answer of one of the operations above, or Nothing for any other operation.</summary>
+    Private Function Podforme4(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        Dim s = Function(v As Object) Convert.ToString(v)
+        Select Case op.Name
+            Case "FP_PopulateGridDnevnik"
+                Dim t As New DataTable("Dnevnik")
+                For Each k In {"POSS_ID", "OdDatum", "DoDatum", "Osoba", "BrojSobe", "POSS_SOB_TIP", "POSS_SOB_KAT", "POSS_FAKTURA_ID"}
+                    t.Columns.Add(k, If(k = "POSS_ID", GetType(Integer), If(k.EndsWith("Datum"), GetType(Date), GetType(String))))
+                Next
+                SyncLock _lock
+                    Dim sobe = Redovi(Kept(firma, "Sobe", False))
+                    For Each p In Redovi(Kept(firma, "Posjete", False)).Where(Function(r) s(r("POSS_OBJEKATID")) = s(ulaz("ObjekatID")))
+                        Dim dan = Function(bor As String, rez As String) If(IsDBNull(p(bor)), p(rez), p(bor))
+                        t.Rows.Add(p("POSS_ID"), dan("POSS_ODBOR", "POSS_ODREZ"), dan("POSS_DOBOR", "POSS_DOREZ"), p("POSS_OSOBAIME"),
+                                   sobe.Where(Function(x) s(x("ID")) = s(p("POSS_SOB_ID"))).Select(Function(x) s(x("Broj"))).FirstOrDefault(),
+                                   p("POSS_SOB_TIP"), p("POSS_SOB_KAT"), If(p.Table.Columns.Contains("POSS_FAKTURA_ID"), p("POSS_FAKTURA_ID"), DBNull.Value))
+                    Next
+                End SyncLock
+                Dim ds As New DataSet(op.Name) : ds.Tables.Add(t)
+                Return New Dictionary(Of String, Object) From {{"", ds}}
+            Case "FP_PopulateGridFakture"
+                Dim ds As New DataSet(op.Name)
+                SyncLock _lock
+                    Dim zag = RobnaTabela(Kept(firma, "Robno", True), "tblRMZag")
+                    Dim t = zag.Clone()
+                    For Each r In zag.Rows.Cast(Of DataRow)().Where(Function(x) s(x("RMZ_SKLADISTE")) = s(ulaz("SkladID")))
+                        t.ImportRow(r)
+                    Next
+                    ds.Tables.Add(t)
+                End SyncLock
+                Return New Dictionary(Of String, Object) From {{"", ds}}
+            Case "FP_Povezi"
+                SyncLock _lock
+                    Dim p = Redovi(Kept(firma, "Posjete", False)).FirstOrDefault(Function(r) s(r("POSS_ID")) = s(ulaz("POSS_ID")))
+                    If p Is Nothing Then Return New Dictionary(Of String, Object) From {{"", "Boravak " & s(ulaz("POSS_ID")) & " ne postoji."}}
+                    If Not p.Table.Columns.Contains("POSS_FAKTURA_ID") Then p.Table.Columns.Add("POSS_FAKTURA_ID", GetType(Integer))
+                    p("POSS_FAKTURA_ID") = ulaz("FakturaID")
+                End SyncLock
+                Return New Dictionary(Of String, Object) From {{"", ""}}
+        End Select
+        Return Nothing
+    End Function
+
+End Class
