@@ -1,7 +1,8 @@
 ' Stand-in cloud server: the answers of sub-dialogs opened only from other screens, worked out from the kept rows.
 ' The hotel journal's "stays > invoices" link (HotelFakturePovezi): the property's kept stays (family "Posjete") with the
 ' invoice they are linked to (FP_PopulateGridDnevnik), the hotel warehouse's kept invoices (Roba.vb's headers,
-' FP_PopulateGridFakture), and the link (FP_Povezi: the invoice's id kept on the stay as POSS_FAKTURA_ID).
+' FP_PopulateGridFakture), and the link (FP_Povezi: the invoice's id kept on the stay as POSS_FAKTURA_ID). The visit
+' window's guest browse (PosjeteSingleBrowse): the kept stays.
 Partial Public Class Store
 
     ''' <summary>The answer of one of the operations above, or Nothing for any other operation.</summary>
@@ -33,6 +34,14 @@ Partial Public Class Store
                         t.ImportRow(r)
                     Next
                     ds.Tables.Add(t)
+                End SyncLock
+                Return New Dictionary(Of String, Object) From {{"", ds}}
+            Case "PosjeteSingleBrowse"
+                ' The visit window's guest browse: the kept stays, whose guest, address and document fill a new stay.
+                Dim ds As New DataSet(op.Name)
+                SyncLock _lock
+                    Dim posjete = Kept(firma, "Posjete", False)
+                    ds.Tables.Add(If(posjete Is Nothing OrElse posjete.Tables.Count = 0, New DataTable("Posjete"), posjete.Tables(0).Copy()))
                 End SyncLock
                 Return New Dictionary(Of String, Object) From {{"", ds}}
             Case "FP_Povezi"

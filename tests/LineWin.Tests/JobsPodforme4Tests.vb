@@ -55,4 +55,108 @@ Public Class JobsPodforme4Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub VisitWindowTakesTheGuestOfAKeptStayFromTheBrowse()
+        Using f = JobsHotelTests.Glavna()
+            JobsHotelTests.Hotel(f)
+            JobsHotelTests.TipoviKategorije(f)
+            JobsHotelTests.SobeHotela(f)
+            Dim ids = JobsHotelTests.Boravci(f, {"G1", "G2"})
+            Dim w As PosjeteSingleWin = Nothing
+            ZatvoriPoruke(Sub() w = Otvori(Of PosjeteSingleWin)(f, f.rpHOTEL, f.hotCheckIn))
+            Klik(w.lblGostIme)
+            Dim b = Application.OpenForms.OfType(Of PosjeteSingleBrowse)().Single()
+            Dim redovi = JobsHotelTests.Redovi(b.GView)
+            Assert.Equal({"Ana Anic", "Marko Maric"}, redovi.Select(Function(r) CStr(r("POSS_OSOBAIME"))).OrderBy(Function(x) x))
+            b.GView.FocusedRowHandle = redovi.FindIndex(Function(r) CStr(r("POSS_OSOBAIME")) = "Marko Maric")
+            Klik(b.btnSnimi)
+            Assert.True(b.IsDisposed)
+            Assert.Equal("Marko Maric", w.txtOsobaIme.Text)
+            Assert.Equal(1, CInt(w.cboDrzava.EditValue))
+            ZatvoriPoruke(Sub() w.Close())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GKJournalChangesTheDescriptionOfTheChosenLinesWithTheirPartner()
+        server.Stop()
+        server = StandInServer()
+        Dim G = JobsGKUpitTests.G
+        JobsGKUpitTests.Konta({"2110", "Kupci u zemlji", "152"}, {"6110", "Prihodi od prodaje", ""})
+        ' Order 10-2 (2110 P1 debit 100 / 6110 credit 100) through the journal's own synchronous save, with the lines' balance.
+        classGKDnevni.cachoGKMaster_CreateStructure()
+        Dim t = classGKDnevni.cachoGKMaster.Clone()
+        For Each s In {({"2110", "P1", "Kupac Jedan", "100"}), ({"6110", "", "", "-100"})}
+            Dim r = t.NewRow()
+            r("GKM_ID") = -t.Rows.Count - 1 : r("GKM_VN") = "10" : r("GKM_NALOG") = "2" : r("GKM_DATNALOG") = New Date(CInt(G), 4, 1) : r("GKM_GODINA") = CShort(G)
+            r("GKM_KONTO") = s(0) : r("GKM_PARTNER") = s(1) : r("PARTNER") = s(2) : r("GKM_OPIS") = "Izvod" : r("GKM_DATDOK") = New Date(CInt(G), 4, 1)
+            r("GKM_DUGUJE") = Math.Max(CDec(s(3)), 0D) : r("GKM_POTRAZUJE") = Math.Max(-CDec(s(3)), 0D) : r("GKM_SALDO") = CDec(s(3))
+            t.Rows.Add(r)
+            Dim poruka = ""
+            Call New classSnimiGKDnevni(True, Drow_DS(r, False)).SnimiStakvuSync(poruka)
+            Assert.Equal("", poruka)
+        Next
+        Using f As New MainForm
+            Dim d = JobsGKUpitTests.Prikazi(Of GKDnevniForm)(f, f.GKUnosPodataka)
+            Assert.True(SacekajDok(Function() d.GView.RowCount = 2))
+            d.GView.SelectAll()
+            ' First no text (the warning, the dialog stays), then "Uplata" with each line's partner.
+            Assert.Equal(1, JobsServisTests.UDijalogu(Of PromjenaOpisaUpitna)(Sub() d.cm_update_opis.PerformClick(),
+                                                                               Sub(u)
+                                                                                   Klik(u.btnSnimi)
+                                                                                   Assert.False(u.IsDisposed)
+                                                                                   u.txtOpis.Text = "Uplata"
+                                                                                   u.cePartner.Checked = True
+                                                                                   Klik(u.btnSnimi)
+                                                                               End Sub))
+            Assert.True(SacekajDok(Function() d.GView.RowCount = 2))
+            Dim opisi = Enumerable.Range(0, 2).Select(Function(i) CStr(d.GView.GetRowCellValue(i, d.colGKM_OPIS))).OrderBy(Function(x) x)
+            Assert.Equal({"Uplata", "Uplata Kupac Jedan"}, opisi)
+            d.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub POSTillTakesALyonessCardOfMoreThanEightDigitsStartingWith77()
+        server.Stop()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, JobsPOSTests.Podaci(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+        Const kljuc As String = "Software\lorneTra\LineWin"
+        Using rk = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(kljuc)
+            rk.SetValue("ELPOSProdavnica", "2")
+            rk.SetValue("ELPOSKasa", "1")
+        End Using
+        Dim pro = GL_PRO
+        GL_PRO = 1
+        Try
+            ZatvoriPoruke(Sub()
+                              JobsPOSTests.Ucitaj()
+                              InicijalizacijaPosKase()
+                          End Sub)
+            Using f As New MainForm
+                Dim kasa = Otvori(Of POSForm)(f, f.rpMP, f.btnMPPOS)
+                ZatvoriPoruke(Sub() JobsPOSTests.Ucitana(kasa))
+                Dim pocetni = kasa.btnLyonessReminder.Text
+                ' A card not starting with 77 is cleared and the dialog stays; then a card of ten digits.
+                JobsServisTests.UDijalogu(Of LyonessKarticaUnos)(Sub() Klik(kasa.btnLyonessReminder),
+                                                               Sub(l)
+                                                                   JobsPOSTests.Unesi(l.lyonessKartica, "123456789")
+                                                                   Assert.Equal("", l.lyonessKartica.Text)
+                                                                   Assert.False(l.IsDisposed)
+                                                                   ' Mono's Close validates the children again, which here would close again without end: the field
+                                                                   ' is left (Unesi) as a person leaves it, and the closing does not validate it a second time.
+                                                                   l.lyonessKartica.CausesValidation = False
+                                                                   JobsPOSTests.Unesi(l.lyonessKartica, "7712345678")
+                                                               End Sub)
+                Assert.Equal("7712345678", kasa.btnLyonessReminder.Text)
+                Assert.Equal("7712345678", JobsPOSTests.Polje(Of String)(kasa, "lyonessCardIDpolje"))
+                kasa.Close()
+            End Using
+        Finally
+            GL_PRO = pro
+            Microsoft.Win32.Registry.CurrentUser.OpenSubKey(kljuc, True)?.DeleteValue("ELPOSProdavnica", False)
+            Microsoft.Win32.Registry.CurrentUser.OpenSubKey(kljuc, True)?.DeleteValue("ELPOSKasa", False)
+        End Try
+    End Sub
+
 End Class
