@@ -2,7 +2,8 @@
 ' The hotel journal's "stays > invoices" link (HotelFakturePovezi): the property's kept stays (family "Posjete") with the
 ' invoice they are linked to (FP_PopulateGridDnevnik), the hotel warehouse's kept invoices (Roba.vb's headers,
 ' FP_PopulateGridFakture), and the link (FP_Povezi: the invoice's id kept on the stay as POSS_FAKTURA_ID). The visit
-' window's guest browse (PosjeteSingleBrowse): the kept stays.
+' window's guest browse (PosjeteSingleBrowse): the kept stays; its reservation copy (PosjeteMaster: Master_PopulateGrid, the
+' property's kept rooms; CopyRez_Snimi, the stay copied under the next id into each chosen room).
 Partial Public Class Store
 
     ''' <summary>The answer of one of the operations above, or Nothing for any other operation.</summary>
@@ -44,6 +45,34 @@ Partial Public Class Store
                     ds.Tables.Add(If(posjete Is Nothing OrElse posjete.Tables.Count = 0, New DataTable("Posjete"), posjete.Tables(0).Copy()))
                 End SyncLock
                 Return New Dictionary(Of String, Object) From {{"", ds}}
+            Case "Master_PopulateGrid"
+                ' The visit's master window: the property's kept rooms.
+                Dim t As New DataTable("Sobe")
+                For Each k In {"SOB_ID", "SOB_BROJ", "SOB_TIPID", "SOB_KATEGORIJAID"}
+                    t.Columns.Add(k, If(k = "SOB_ID", GetType(Integer), GetType(String)))
+                Next
+                SyncLock _lock
+                    For Each r In Redovi(Kept(firma, "Sobe", False)).Where(Function(x) s(x("ObjekatID")) = s(ulaz("ObjekatID"))).OrderBy(Function(x) s(x("Broj")))
+                        t.Rows.Add(r("ID"), r("Broj"), r("Tip"), r("Kat"))
+                    Next
+                End SyncLock
+                Dim ds As New DataSet(op.Name) : ds.Tables.Add(t)
+                Return New Dictionary(Of String, Object) From {{"", ds}}
+            Case "CopyRez_Snimi"
+                ' The reservation copied: the stay FromID again, under the next id, in each room of ChildSobeIDS.
+                SyncLock _lock
+                    Dim tp = Kept(firma, "Posjete", True).Tables(0)
+                    Dim izvor = tp.Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) s(r("POSS_ID")) = s(ulaz("FromID")))
+                    If izvor Is Nothing Then Return New Dictionary(Of String, Object) From {{"", "Boravak " & s(ulaz("FromID")) & " ne postoji."}}
+                    For Each soba In s(ulaz("ChildSobeIDS")).Split({","c}, StringSplitOptions.RemoveEmptyEntries)
+                        Dim n = tp.NewRow()
+                        n.ItemArray = izvor.ItemArray
+                        n("POSS_ID") = tp.Rows.Cast(Of DataRow)().Max(Function(r) CInt(r("POSS_ID"))) + 1
+                        n("POSS_SOB_ID") = CInt(soba)
+                        tp.Rows.Add(n)
+                    Next
+                End SyncLock
+                Return New Dictionary(Of String, Object) From {{"", ""}}
             Case "FP_Povezi"
                 SyncLock _lock
                     Dim p = Redovi(Kept(firma, "Posjete", False)).FirstOrDefault(Function(r) s(r("POSS_ID")) = s(ulaz("POSS_ID")))

@@ -78,7 +78,43 @@ Public Class JobsPodforme4Tests
     End Sub
 
     <Fact>
+    Public Sub VisitWindowCopiesTheReservationIntoTheChosenRoom()
+        Using f = JobsHotelTests.Glavna()
+            JobsHotelTests.Hotel(f)
+            JobsHotelTests.TipoviKategorije(f)
+            JobsHotelTests.SobeHotela(f)
+            ' A new stay of Ana, saved by the copy button, then the copy into the second room.
+            Dim w As PosjeteSingleWin = Nothing
+            ZatvoriPoruke(Sub() w = Otvori(Of PosjeteSingleWin)(f, f.rpHOTEL, f.hotCheckIn))
+            Dim sobe = CType(w.gboSoba.Properties.DataSource, DataTable)
+            w.txtOsobaIme.Text = "Ana Anic"
+            w.gboGost.EditValue = "G1"
+            w.cboTip.EditValue = "DBL"
+            w.cboKat.EditValue = "LUX"
+            w.gboSoba.EditValue = sobe.Rows(0)("VM")
+            w.gboUsluga.EditValue = "N1"
+            w.cboDrzava.EditValue = 1
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(w.btnCopyRez)))
+            Dim m = Application.OpenForms.OfType(Of PosjeteMaster)().Single()
+            Dim redovi = JobsHotelTests.Redovi(m.GView)
+            Assert.Equal(sobe.Rows.Count, redovi.Count)
+            JobsPOSTests.Polje(Of GridCheckMarkSelection)(m, "selektiranO").SelectRow(redovi.FindIndex(Function(r) CInt(r("SOB_ID")) = CInt(sobe.Rows(1)("VM"))), True)
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(m.btnSave)))
+            Assert.True(m.IsDisposed)
+            ZatvoriPoruke(Sub() w.Close())
+            ' The guest browse of a new visit: Ana's stay twice.
+            ZatvoriPoruke(Sub() w = Otvori(Of PosjeteSingleWin)(f, f.rpHOTEL, f.hotCheckIn))
+            Klik(w.lblGostIme)
+            Dim b = Application.OpenForms.OfType(Of PosjeteSingleBrowse)().Single()
+            Assert.Equal({"Ana Anic", "Ana Anic"}, JobsHotelTests.Redovi(b.GView).Select(Function(r) CStr(r("POSS_OSOBAIME"))))
+            b.Close()
+            ZatvoriPoruke(Sub() w.Close())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub GKJournalChangesTheDescriptionOfTheChosenLinesWithTheirPartner()
+        JobsHotelTests.SacekajUcitavanja()
         server.Stop()
         server = StandInServer()
         Dim G = JobsGKUpitTests.G
@@ -118,6 +154,7 @@ Public Class JobsPodforme4Tests
 
     <Fact>
     Public Sub POSTillTakesALyonessCardOfMoreThanEightDigitsStartingWith77()
+        JobsHotelTests.SacekajUcitavanja()
         server.Stop()
         server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, JobsPOSTests.Podaci(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
         server.Start()
