@@ -113,6 +113,34 @@ Public Class JobsPodforme4Tests
     End Sub
 
     <Fact>
+    Public Sub PaymentWaysKeepTheZingSettingsAndWarnOfEmptyFields()
+        ' The firm's documents folder, where the settings file goes.
+        Dim folder = gMyDocFolder & gFirmaGUID
+        If Directory.Exists(folder) Then Directory.Delete(folder, True)
+        Directory.CreateDirectory(folder)
+        Using f = JobsHotelTests.Glavna()
+            Dim n = JobsHotelTests.OtvoriStavku(Of NaciniPlacanjaForm)(f, f.rpSIF, f.SIFNaciniPlacanja)
+            Klik(n.btnPostavkeZing)
+            Dim z = JobsAlatiTests.Ucitaj(f.MdiChildren.OfType(Of NacinPlacanjaZingF)().Single())
+            ' No user name and no PIN: the warning, the window stays.
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(z.btnSnimi)))
+            Assert.False(z.IsDisposed)
+            z.txtKorisnickoIme.Text = "kasa1"
+            z.txtPIN.Text = "4321"
+            z.chkPOSQR.Checked = True
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(z.btnSnimi)))
+            Assert.True(z.IsDisposed)
+            ' Opened again from the payment ways: the kept settings.
+            Klik(n.btnPostavkeZing)
+            z = JobsAlatiTests.Ucitaj(f.MdiChildren.OfType(Of NacinPlacanjaZingF)().Single())
+            Assert.Equal({"localhost:8910", "kasa1", "4321"}, {z.txtServer.Text, z.txtKorisnickoIme.Text, z.txtPIN.Text})
+            Assert.True(z.chkPOSQR.Checked)
+            z.Close()
+            n.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub GKJournalChangesTheDescriptionOfTheChosenLinesWithTheirPartner()
         JobsHotelTests.SacekajUcitavanja()
         server.Stop()
