@@ -1,19 +1,15 @@
-Imports System.IO
-Imports System.Windows.Forms
-Imports LineWin
-
 ' Sub-dialogs reached only from other screens (issue 20): the host is opened from its ribbon item, the dialog from the
 ' host's own control, and what the dialog did is read back on it or on the host. Seeds and screen helpers are the
-' siblings' (JobsHotelTests, JobsGKTests), called, not copied.
+' siblings' (JobsHotelTests, JobsGKUpitTests, JobsPOSTests, JobsServisTests, JobsAlatiTests), called, not copied.
 Public Class JobsPodforme4Tests
     Implements IDisposable
 
     Private server As CloudServer.Server
 
     Public Sub New()
-        gMyDocFolder = Path.Combine(Path.GetTempPath(), "JobsPodforme4Docs") & "\"
+        gMyDocFolder = IO.Path.Combine(IO.Path.GetTempPath(), "JobsPodforme4Docs") & "\"
         Prijavi()
-        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, JobsHotelTests.Skladista(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, JobsHotelTests.Skladista(), IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
         server.Start()
     End Sub
 
@@ -40,7 +36,7 @@ Public Class JobsPodforme4Tests
             ' The journal's option 5: the stays and the warehouse's invoices; Ana's stay linked to her invoice.
             Dim z = Otvori(Of HotelZurnalForm)(f, f.rpHOTEL, f.hotZurnal)
             z.cboOpcije.EditValue = 5S
-            Dim p = Application.OpenForms.OfType(Of HotelFakturePovezi)().Single()
+            Dim p = Windows.Forms.Application.OpenForms.OfType(Of HotelFakturePovezi)().Single()
             Dim stays = JobsHotelTests.Redovi(p.GVDnevnik)
             Assert.Equal(ids.OrderBy(Function(x) x), stays.Select(Function(r) CInt(r("POSS_ID"))).OrderBy(Function(x) x))
             Assert.Equal({broj}, JobsHotelTests.Redovi(p.GVFakture).Select(Function(r) CInt(r("RMZ_ID"))))
@@ -65,7 +61,7 @@ Public Class JobsPodforme4Tests
             Dim w As PosjeteSingleWin = Nothing
             ZatvoriPoruke(Sub() w = Otvori(Of PosjeteSingleWin)(f, f.rpHOTEL, f.hotCheckIn))
             Klik(w.lblGostIme)
-            Dim b = Application.OpenForms.OfType(Of PosjeteSingleBrowse)().Single()
+            Dim b = Windows.Forms.Application.OpenForms.OfType(Of PosjeteSingleBrowse)().Single()
             Dim redovi = JobsHotelTests.Redovi(b.GView)
             Assert.Equal({"Ana Anic", "Marko Maric"}, redovi.Select(Function(r) CStr(r("POSS_OSOBAIME"))).OrderBy(Function(x) x))
             b.GView.FocusedRowHandle = redovi.FindIndex(Function(r) CStr(r("POSS_OSOBAIME")) = "Marko Maric")
@@ -95,7 +91,7 @@ Public Class JobsPodforme4Tests
             w.gboUsluga.EditValue = "N1"
             w.cboDrzava.EditValue = 1
             Assert.Equal(0, ZatvoriPoruke(Sub() Klik(w.btnCopyRez)))
-            Dim m = Application.OpenForms.OfType(Of PosjeteMaster)().Single()
+            Dim m = Windows.Forms.Application.OpenForms.OfType(Of PosjeteMaster)().Single()
             Dim redovi = JobsHotelTests.Redovi(m.GView)
             Assert.Equal(sobe.Rows.Count, redovi.Count)
             JobsPOSTests.Polje(Of GridCheckMarkSelection)(m, "selektiranO").SelectRow(redovi.FindIndex(Function(r) CInt(r("SOB_ID")) = CInt(sobe.Rows(1)("VM"))), True)
@@ -105,7 +101,7 @@ Public Class JobsPodforme4Tests
             ' The guest browse of a new visit: Ana's stay twice.
             ZatvoriPoruke(Sub() w = Otvori(Of PosjeteSingleWin)(f, f.rpHOTEL, f.hotCheckIn))
             Klik(w.lblGostIme)
-            Dim b = Application.OpenForms.OfType(Of PosjeteSingleBrowse)().Single()
+            Dim b = Windows.Forms.Application.OpenForms.OfType(Of PosjeteSingleBrowse)().Single()
             Assert.Equal({"Ana Anic", "Ana Anic"}, JobsHotelTests.Redovi(b.GView).Select(Function(r) CStr(r("POSS_OSOBAIME"))))
             b.Close()
             ZatvoriPoruke(Sub() w.Close())
@@ -116,8 +112,8 @@ Public Class JobsPodforme4Tests
     Public Sub PaymentWaysKeepTheZingSettingsAndWarnOfEmptyFields()
         ' The firm's documents folder, where the settings file goes.
         Dim folder = gMyDocFolder & gFirmaGUID
-        If Directory.Exists(folder) Then Directory.Delete(folder, True)
-        Directory.CreateDirectory(folder)
+        If IO.Directory.Exists(folder) Then IO.Directory.Delete(folder, True)
+        IO.Directory.CreateDirectory(folder)
         Using f = JobsHotelTests.Glavna()
             Dim n = JobsHotelTests.OtvoriStavku(Of NaciniPlacanjaForm)(f, f.rpSIF, f.SIFNaciniPlacanja)
             Klik(n.btnPostavkeZing)
@@ -184,7 +180,7 @@ Public Class JobsPodforme4Tests
     Public Sub POSTillTakesALyonessCardOfMoreThanEightDigitsStartingWith77()
         JobsHotelTests.SacekajUcitavanja()
         server.Stop()
-        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, JobsPOSTests.Podaci(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, JobsPOSTests.Podaci(), IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
         server.Start()
         Const kljuc As String = "Software\lorneTra\LineWin"
         Using rk = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(kljuc)
