@@ -246,11 +246,12 @@ Public Class JobsUpitRobnoTests
             izbor.SelectRow(0, True)
             Dim redovi = Ispisano(l.btnPrintaj)
             Dim kol = Function(x As Decimal) String.Format("{0:n" & gK & "}", x)
-            ' Code, catalogue number, name, price, stock, value (at the screen's retail price: A1 in 17.10, out 9.36).
+            ' Code, catalogue number, name, price, stock, value (at the price the screen proposes, the cost price: A1 in
+            ' 12.00, out 4.00; A2 in 12.00).
             Dim a1 = redovi.Single(Function(r) r(0) = "A1")
             Dim a2 = redovi.Single(Function(r) r(0) = "A2")
-            Assert.Equal({"Mlijeko", kol(6), FormatNumber(7.74, 2)}, {a1(2), a1(4), a1(5)})
-            Assert.Equal({"Hljeb", kol(20), FormatNumber(17, 2)}, {a2(2), a2(4), a2(5)})
+            Assert.Equal({"Mlijeko", kol(6), FormatNumber(8, 2)}, {a1(2), a1(4), a1(5)})
+            Assert.Equal({"Hljeb", kol(20), FormatNumber(12, 2)}, {a2(2), a2(4), a2(5)})
             ZatvoriPoruke(Sub() l.Close())
         End Using
     End Sub
