@@ -5,7 +5,8 @@
 ' tax, the tax all in the first instalment), the last taking the rounding; nothing is marked paid. A calculation's price
 ' check (KontrolaCijena_PopulateGrid): its lines' prices against the warehouse's price list. A wholesale line's retail
 ' calculation (KalkMP_Grid, and the DTMP table its save sends; KalkMP_Grid_Svi/_Snimi_Svi for several lines): per retail
-' warehouse, kept for the line and set as its prices.
+' warehouse, kept for the line and set as its prices. A calculation's dependent costs (ZavisniPamti from Roba.vb's SaveZag;
+' PopulateGridKalkZavisni, Artikal_ZavisniTroskoviNaKalkulaciji).
 Partial Public Class Store
 
     ''' <summary>The answer of one of the operations above, or Nothing for any other operation.</summary>
@@ -95,6 +96,10 @@ Partial Public Class Store
                 Dim pogled As New DataSet("KalkMP")
                 pogled.Tables.Add(t)
                 Return New Dictionary(Of String, Object) From {{"", pogled}, {"sMessage", ""}}
+            Case "PopulateGridKalkZavisni", "Artikal_ZavisniTroskoviNaKalkulaciji"
+                ' A calculation's dependent costs, kept from its header's save (ZavisniPamti): as its grid shows them, or per cost
+                ' with the base a line's share is worked from (the header's net invoice value in KM and its VAT).
+                Return Odgovor(op, New Dictionary(Of String, Object) From {{"retDS", ZavisniKalkulacije(firma, CInt(ulaz("ZagID")), op.Name = "PopulateGridKalkZavisni")}, {"sMessage", ""}})
             Case "KalkMP_Grid_Svi", "KalkMP_Snimi_Svi"
                 ' The retail calculation of a calculation's lines (those of the codes sent, 'A1','A2'; all when none): a row per
                 ' line and retail warehouse, on the line's VPC (VrstaOsnovice 0) or NC (1), as KalkMP_Grid; its save keeps each row.
@@ -223,5 +228,61 @@ Partial Public Class Store
             c2("SKC_CIJENABEZ") = If(t.Columns("SKC_CIJENABEZ").DataType Is GetType(String), CDec(r("KMP_VPC")).ToString(Globalization.CultureInfo.InvariantCulture), r("KMP_VPC"))
         End SyncLock
     End Sub
+
+    ''' <summary>A calculation's dependent costs (the table its header's save sends, KZ_TRO_ID...), kept for the header.</summary>
+    Private Shared Sub ZavisniPamti(ds As DataSet, zaglavlje As DataRow, xDT As Object)
+        Dim np = TryCast(xDT, DataTable)
+        If np Is Nothing OrElse Not np.Columns.Contains("KZ_TRO_ID") Then Return
+        If Not ds.Tables.Contains("tblRMZavisni") Then
+            Dim nova = np.Clone()
+            nova.TableName = "tblRMZavisni" : nova.PrimaryKey = Nothing
+            ds.Tables.Add(nova)
+        End If
+        Dim t = ds.Tables("tblRMZavisni")
+        Dim id = CInt(zaglavlje("RMZ_ID"))
+        For Each r In t.Select("ZAG_ID = " & id)
+            t.Rows.Remove(r)
+        Next
+        For Each r As DataRow In np.Rows
+            If r.RowState = DataRowState.Deleted Then Continue For
+            Dim n = t.NewRow()
+            For Each c As DataColumn In np.Columns
+                If t.Columns.Contains(c.ColumnName) Then n(c.ColumnName) = r(c)
+            Next
+            n("ZAG_ID") = id
+            t.Rows.Add(n)
+        Next
+    End Sub
+
+    Private Function ZavisniKalkulacije(firma As String, zagId As Integer, kaoGrid As Boolean) As DataTable
+        Dim broj = Function(r As DataRow, k As String) If(r Is Nothing OrElse Not r.Table.Columns.Contains(k) OrElse IsDBNull(r(k)), 0D, CDec(r(k)))
+        Dim vrste = Redovi(Kept(firma, "Troskovi", False))
+        SyncLock _lock
+            Dim ds = Kept(firma, "Robno", True)
+            Dim troskovi = If(ds.Tables.Contains("tblRMZavisni"), ds.Tables("tblRMZavisni").Select("ZAG_ID = " & zagId), New DataRow() {})
+            If kaoGrid Then
+                Dim g = If(ds.Tables.Contains("tblRMZavisni"), ds.Tables("tblRMZavisni").Clone(), New DataTable())
+                g.TableName = "Zavisni"
+                If Not g.Columns.Contains("KZ_ID") Then g.Columns.Add("KZ_ID", GetType(Integer))
+                For Each r In troskovi
+                    g.ImportRow(r)
+                Next
+                Return g
+            End If
+            Dim zag = RobnaTabela(ds, "tblRMZag").Select("RMZ_ID = " & zagId).FirstOrDefault()
+            Dim t As New DataTable("ZavisniTroskovi")
+            t.Columns.Add("TRO_ID", GetType(Integer)) : t.Columns.Add("TRO_NAZIV") : t.Columns.Add("TRO_OSNOVICA") : t.Columns.Add("TRO_CARINA", GetType(Integer))
+            For Each k In {"KZ_IZNOS", "KZ_PDV", "KZ_OSNOVICA_CARINA", "ZavIznos", "ZavPosto", "Masa", "Zapremina", "NetoFakturnaKM", "RMZ_PDVDA"}
+                t.Columns.Add(k, GetType(Decimal))
+            Next
+            For Each r In troskovi
+                Dim v = vrste.FirstOrDefault(Function(x) Convert.ToString(x("TRO_ID")) = Convert.ToString(r("KZ_TRO_ID")))
+                Dim osnovice = If(v Is Nothing OrElse Not v.Table.Columns.Contains("TRO_OSNOVICA"), "", Convert.ToString(v("TRO_OSNOVICA")))
+                ' The articles keep no gross mass or volume here: 0 (the program then gives the line the whole cost by mass or volume).
+                t.Rows.Add(r("KZ_TRO_ID"), r("TRO_NAZIV"), osnovice, CInt(broj(r, "TRO_CARINA")), broj(r, "KZ_IZNOS"), broj(r, "KZ_PDV"), broj(r, "KZ_OSNOVICA_CARINA"), 0D, 0D, 0D, 0D, broj(zag, "RMZ_FAKIZNOS"), broj(zag, "RMZ_PDVDA"))
+            Next
+            Return t
+        End SyncLock
+    End Function
 
 End Class

@@ -53,6 +53,7 @@ Partial Public Class Store
                         Return Odgovor(op, New Dictionary(Of String, Object) From {{"newID", novo}, {"oldID", staro}, {"sOdgovor", "OTAC_ID:" & Prijem(ds, t, red, ulaz)}})
                     End If
                     Dim nalogOtac = If(op.Name = "SaveZag", ProizvodiNaloga(ds, red, vrijednost("xDT")), "")
+                    If op.Name = "SaveZag" Then ZavisniPamti(ds, red, vrijednost("xDT")) ' a calculation's dependent costs (Podforme.vb)
                     Return Odgovor(op, New Dictionary(Of String, Object) From {{"newID", novo}, {"oldID", staro}, {"sOdgovor", nalogOtac}})
                 Case "Nivelacija_Nova", "Inventura_Nova", "InventuraPeriodicna_Nova"
                     Dim skladiste = CInt(vrijednost("Skladiste"))

@@ -15,7 +15,7 @@ Public Class JobsPodformeTests
         Return GetType(JobsFaktureTests).GetMethod(ime, BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, args)
     End Function
 
-    Private Shared Function RM(ByVal ime As String, ParamArray ByVal args As Object()) As Object
+    Friend Shared Function RM(ByVal ime As String, ParamArray ByVal args As Object()) As Object
         Return GetType(JobsRMTests).GetMethod(ime, BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, args)
     End Function
 
@@ -42,7 +42,7 @@ Public Class JobsPodformeTests
     End Sub
 
     ''' <summary>Runs the call that shows a modal dialog of type T and does the work on it once it is open.</summary>
-    Private Shared Sub UDijalogu(Of T As Form)(ByVal poziv As Action, ByVal rad As Action(Of T))
+    Friend Shared Sub UDijalogu(Of T As Form)(ByVal poziv As Action, ByVal rad As Action(Of T))
         Using tm As New Timer With {.Interval = 100}
             AddHandler tm.Tick, Sub()
                                     Dim d = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
@@ -66,8 +66,8 @@ Public Class JobsPodformeTests
         Return CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID))
     End Function
 
-    ''' <summary>The calculations' screen of the VP page with a new receipt from supplier D1 saved (as JobsRMTests makes it).</summary>
-    Private Shared Function NovaKalkulacija(ByVal f As MainForm) As KalkulacijeForm
+    ''' <summary>The calculations' screen of the VP page with a new receipt from supplier D1 saved (as JobsRMTests makes it); prijeSnimanja sets more of the header before its save.</summary>
+    Friend Shared Function NovaKalkulacija(ByVal f As MainForm, Optional ByVal prijeSnimanja As Action(Of KalkulacijeForm) = Nothing) As KalkulacijeForm
         Dim k = Otvori(Of KalkulacijeForm)(f, f.rpVP, f.btnVPKalkulacije)
         RM("Ucitana", k)
         Assert.True(SacekajDok(Function() k.GCZag.DataSource IsNot Nothing))
@@ -79,6 +79,7 @@ Public Class JobsPodformeTests
         k.txtBroj.Text = "1"
         k.deDatumFaktura.EditValue = Today
         k.ceNetoFaktVrijednostEUR.EditValue = 117D
+        If prijeSnimanja IsNot Nothing Then prijeSnimanja(k)
         Assert.Equal(0, ZatvoriPoruke(Sub() Klik(k.btnSnimiZag)))
         Assert.True(SacekajDok(Function() k.GVZag.RowCount = 1 AndAlso CInt(k.GVZag.GetFocusedRowCellValue(k.colRMZ_ID)) > 0))
         Return k
