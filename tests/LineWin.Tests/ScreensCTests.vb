@@ -21,8 +21,9 @@ Public Class ScreensCServer
               T("GrupePopusti", {"MKP_GRUPA", "MKP_POPUST"}, {CShort(3), 5D}))
         Sjeme("BonitetnePeriode", T("Periodi", {"MBP_ID", "MBP_NAZIV"}, {1, "Prvi kvartal"}))
         Sjeme("SpecijalneAkcije", T("Akcije", {"MKD_ID", "MKD_PRODAVNICA", "PRODAVNICA", "MKD_GRUPAARTIKALA", "GRUPAARTIKALA", "MKD_POPUST"}, {1, CShort(1), "", "10", "", 5D}))
-        Sjeme("StanjeBodova", T("Bodovi", {"KontaktID", "Bodovi"}, {4, 1D}, {4, 1D}, {4, 1D}))
-        Sjeme("PregledBodova", T("Promet", {"KontaktID", "MAL_BROJBODOVA"}, {4, 3D}))
+        ' The member 4's card 111 with 3 points kept (the stand-in's points answers are worked out from them, Kontrole.vb).
+        Sjeme("Bodovi", T("Bodovi", {"MAL_ID", "MAL_RMZ_ID", "MAL_KARTICA", "MAL_POTROSACID", "MAL_DATUM_VRIJEME", "MAL_BROJBODOVA", "MAL_PRODAVNICA", "MAL_NAPOMENA", "MAL_VRSTATRANSAKCIJE"},
+                          {1, 0, "111", 4, Today, 3D, CShort(1), "", CShort(0)}))
         Sjeme("Eurostat", T("Ugovori", {"UG_ID", "UG_BROJ"}, {7, "U-7"}))
         Sjeme("Statistika_Dob", T("Dobavljaci", {"Partner", "Iznos"}, {"Dobavljac d.o.o.", 1200D}))
         Sjeme("POS_PregledSmjeneTouch", T("Smjena", {"RMZ_USERID", "KONOBAR", "IZNOS"}, {"U1", "", 10D}))
