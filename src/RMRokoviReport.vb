@@ -34,8 +34,9 @@ Public Class RMRokoviReport
 
         RmIzvjestaji1.Tables.Clear()
         ' A DataTable can belong to only one DataSet, so the table is copied before it is added,
-        ' and the copy outlives the Dispose below.
+        ' and the copy outlives the Dispose below. The layout binds "DTRokovi", so the copy takes that name.
         RmIzvjestaji1.Tables.Add(dData.Tables("RobnoTablica").Copy)
+        RmIzvjestaji1.Tables("RobnoTablica").TableName = "DTRokovi"
         dData.Dispose()
 
         txtTitle.Text = LR(1663, True).ToUpper

@@ -185,6 +185,7 @@ Partial Public Class Store
         If pomocni IsNot Nothing Then Return pomocni
         Dim reversi = Revers(op, firma, ulaz)
         If reversi IsNot Nothing Then Return reversi
+        Dim ostalo2 = Me.Ostalo2(op, firma, ulaz) : If ostalo2 IsNot Nothing Then Return ostalo2 ' a hotel safe deposit's print (Ostalo2.vb)
         ' The contracts for work's print data (BezMenija2.vb).
         Dim ugovoriOD = IspisUgovoraOD(op, firma, ulaz) : If ugovoriOD IsNot Nothing Then Return ugovoriOD
         ' The service's vehicles and work orders, the norms' look-ups, the lease contracts and their Eurostat entries (Servis.vb).

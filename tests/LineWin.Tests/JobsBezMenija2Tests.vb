@@ -35,7 +35,7 @@ Public Class JobsBezMenija2Tests
     End Sub
 
     ''' <summary>Runs the print call; gives the text of the one preview it opened (its document as PDF) and closes it.</summary>
-    Private Shared Function TekstPregleda(ByVal poziv As Action) As String
+    Friend Shared Function TekstPregleda(ByVal poziv As Action) As String
         Dim prije = Application.OpenForms.Cast(Of Form)().ToList()
         poziv()
         Dim pregled = Application.OpenForms.Cast(Of Form)().Except(prije).Single()

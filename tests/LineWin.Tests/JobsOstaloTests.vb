@@ -23,7 +23,7 @@ Public Class JobsOstaloTests
     ''' A seed folder with the company's retail warehouses (the hotel's front desk and minibar take them; the program
     ''' has no save of a warehouse) and one organisational unit (the business premises' unit).
     ''' </summary>
-    Private Shared Function Skladista() As String
+    Friend Shared Function Skladista() As String
         Dim folder = Path.Combine(Path.GetTempPath(), "JobsOstaloSeed")
         Directory.CreateDirectory(folder)
         File.WriteAllText(Path.Combine(folder, "Sklad.xml"), "<Sklad><tblSklad><SKL_ID>10</SKL_ID><SKL_NAZIV>Recepcija</SKL_NAZIV><SKL_VRSTA_SKLADISTA>2</SKL_VRSTA_SKLADISTA><SKL_AKTIVNO>true</SKL_AKTIVNO></tblSklad>" &
@@ -59,7 +59,7 @@ Public Class JobsOstaloTests
     ''' The main window as the program starts it for the signed-in user (the company choice closed, which keeps the
     ''' company; the code lists load), then the licence flags of the four pages; a screen it opens loads once shown.
     ''' </summary>
-    Private Shared Function Glavna() As MainForm
+    Friend Shared Function Glavna() As MainForm
         gAutoLoginKorisnik = "admin"
         gAutoLoginPassword = "admin123"
         Dim f As New MainForm
@@ -168,7 +168,7 @@ Public Class JobsOstaloTests
     End Sub
 
     ''' <summary>The hotel property the hotel screens work on, saved and chosen through the property list.</summary>
-    Private Shared Sub Hotel(ByVal f As MainForm)
+    Friend Shared Sub Hotel(ByVal f As MainForm)
         Dim o = Otvori(Of ObjektiForm)(f, f.rpHOTEL, f.hotObjekti)
         If o.GView.RowCount = 0 Then
             Klik(o.btnNovi)

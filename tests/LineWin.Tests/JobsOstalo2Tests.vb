@@ -1,0 +1,56 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports LineWin
+
+' Leftovers of the forms and reports that no test ran: each opened from its host screen as a person opens it, the
+' program's own code doing the work against the stand-in cloud server (stubs/CloudServer, Ostalo2.vb answers).
+Public Class JobsOstalo2Tests
+    Implements IDisposable
+
+    Private ReadOnly server As CloudServer.Server
+
+    Public Sub New()
+        gMyDocFolder = Path.Combine(Path.GetTempPath(), "JobsOstalo2Docs_" & Guid.NewGuid().ToString("N")) & "\"
+        Prijavi()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, JobsOstaloTests.Skladista(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Sacekaj(5)
+        server.Stop()
+    End Sub
+
+    ' The hotel safe (SafeForm btnPrintaj -> SefSingleReport): of two deposits the focused one prints its guest and what
+    ' was left (the other's not); a deposit without a guest is refused first.
+    <Fact>
+    Public Sub SafeDepositPrintsTheFocusedGuestsDeposit()
+        Dim licence = {GL_HOTEL, GL_REAL, GL_BUILD, GL_SERVISI}
+        Using f = JobsOstaloTests.Glavna()
+            Try
+                JobsOstaloTests.Hotel(f)
+                Dim s = Otvori(Of SafeForm)(f, f.rpHOTEL, f.hotSafe)
+                Klik(s.btnNovi)
+                s.txtOpisIn.Text = "Laptop"
+                Assert.Equal(1, ZatvoriPoruke(Sub() Klik(s.btnSnimi)))
+                For Each par In {({"Gost 101", "Pasos i sat"}), ({"Gost 205", "Novcanik"})}
+                    Klik(s.btnNovi)
+                    s.txtPartner.Text = par(0)
+                    s.txtOpisIn.Text = par(1)
+                    Klik(s.btnSnimi)
+                Next
+                Assert.Equal(2, s.GView.RowCount)
+                s.GView.FocusedRowHandle = Enumerable.Range(0, 2).Single(Function(r) CStr(s.GView.GetDataRow(r)("PartnerID")) = "Gost 205")
+                Dim tekst = JobsBezMenija2Tests.TekstPregleda(Sub() Klik(s.btnPrintaj))
+                ' The guest's name sits in the report header, which the DevExpress stand-in prints without a row.
+                Assert.Contains("Novcanik", tekst)
+                Assert.Contains(GetUser.Ime & " " & GetUser.Prezime, tekst)
+                Assert.DoesNotContain("Pasos i sat", tekst)
+                s.Close()
+            Finally
+                GL_HOTEL = licence(0) : GL_REAL = licence(1) : GL_BUILD = licence(2) : GL_SERVISI = licence(3)
+            End Try
+        End Using
+    End Sub
+
+End Class
