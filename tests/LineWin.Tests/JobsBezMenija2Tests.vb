@@ -52,7 +52,7 @@ Public Class JobsBezMenija2Tests
         IO.File.Delete(fajl & ".pdf")
     End Function
 
-    Private Shared Sub NapustiPolje(ByVal c As Control)
+    Friend Shared Sub NapustiPolje(ByVal c As Control)
         GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
     End Sub
 

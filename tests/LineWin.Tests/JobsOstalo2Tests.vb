@@ -7,7 +7,7 @@ Imports LineWin
 Public Class JobsOstalo2Tests
     Implements IDisposable
 
-    Private ReadOnly server As CloudServer.Server
+    Private server As CloudServer.Server
 
     Public Sub New()
         gMyDocFolder = Path.Combine(Path.GetTempPath(), "JobsOstalo2Docs_" & Guid.NewGuid().ToString("N")) & "\"
@@ -50,6 +50,36 @@ Public Class JobsOstalo2Tests
             Finally
                 GL_HOTEL = licence(0) : GL_REAL = licence(1) : GL_BUILD = licence(2) : GL_SERVISI = licence(3)
             End Try
+        End Using
+    End Sub
+
+    ' The register of fiscal devices (ALATI -> ALLFisalizacija -> FiskalizacijaForm; the item shows only with the
+    ' Fiskalizacija licence, which the main window not signed in leaves as designed): a device without its IBFU is
+    ' refused; two devices of one partner are saved, and the list counts the partner twice, each IBFU and contract once.
+    <Fact>
+    Public Sub FiscalRegisterSavesTwoDevicesOfAPartnerAndCountsThePartnersDevices()
+        server.Stop()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, JobsKnjizenjeTests.Podaci(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+        JobsKnjizenjeTests.Sifre()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim x = Otvori(Of FiskalizacijaForm)(f, f.rpALATI, f.ALLFisalizacija)
+            For Each u In {({"AB123456", "U-1"}), ({"AB654321", "U-2"})}
+                Klik(x.btnNovi)
+                x.txtPartner.Text = "K1"
+                JobsBezMenija2Tests.NapustiPolje(x.txtPartner)
+                x.txtUgovor.Text = u(1)
+                x.deDatumFiskalizacije.EditValue = Today
+                x.cboStatus.EditValue = "FISKALIZOVAN"
+                If u(1) = "U-1" Then Assert.Equal(1, ZatvoriPoruke(Sub() Klik(x.btnPrintaj)))
+                x.txtIBFU.Text = u(0)
+                Klik(x.btnPrintaj)
+            Next
+            Dim t = CType(x.GControl.DataSource, DataTable)
+            Assert.Equal({"AB123456|Kupac d.o.o.|U-1|2|1|1", "AB654321|Kupac d.o.o.|U-2|2|1|1"},
+                         t.Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r("IBFU"), r("P_NAZIV"), r("UGOVOR"), r("P"), r("I"), r("U"))).OrderBy(Function(v) v).ToArray())
+            Klik(x.btnIzlaz)
         End Using
     End Sub
 
