@@ -83,4 +83,45 @@ Public Class JobsOstalo2Tests
         End Using
     End Sub
 
+    ' The fiscal printer's cash deposit (ALATI -> btnPOMFiskalni -> FiskalnePostavkeForm, btnUnosNovca -> InputForma): an
+    ' amount with decimals is refused; 13 is sent as a deposit, -5 as a payout, each as the NSC printer's command file.
+    <Fact>
+    Public Sub CashDepositAsksTheAmountAndSendsDepositAndPayoutToThePrinter()
+        Dim folder = Path.Combine(Path.GetTempPath(), "JobsOstalo2NSC_" & Guid.NewGuid().ToString("N")) & Path.DirectorySeparatorChar
+        Directory.CreateDirectory(folder)
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim s = JobsAlatiTests.Pokreni(Of FiskalnePostavkeForm)(f, f.rpALATI, f.btnPOMFiskalni)
+            s.rgPrinteri.EditValue = CShort(FiskalniPrinter.NSC)
+            s.txtOUT.Text = folder
+            ' Answers the amount's question with the text; gives how many other windows (messages) it closed.
+            Dim unesi = Function(iznos As String) As Integer
+                            Dim poruke = 0
+                            Using t As New Timer With {.Interval = 100}
+                                AddHandler t.Tick, Sub()
+                                                       Dim m = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal)
+                                                       If TypeOf m Is InputForma Then
+                                                           CType(m, InputForma).txtUpis.Text = iznos
+                                                           CType(m, InputForma).btnOK.PerformClick()
+                                                       ElseIf m IsNot Nothing Then
+                                                           m.Close() : poruke += 1
+                                                       End If
+                                                   End Sub
+                                t.Start()
+                                Klik(s.btnUnosNovca)
+                                t.Stop()
+                            End Using
+                            Return poruke
+                        End Function
+            Assert.Equal(1, unesi("12,40"))
+            Assert.False(File.Exists(folder & "Komande.txt"))
+            For Each par In {({"13", "0;13"}), ({"-5", "1;5"})}
+                Assert.Equal(0, unesi(par(0)))
+                Assert.Contains(par(1), File.ReadAllText(folder & "Komande.txt"))
+            Next
+            s.Close()
+        End Using
+        Directory.Delete(folder, True)
+    End Sub
+
 End Class
