@@ -35,7 +35,7 @@ Public Class JobsBezMenija2Tests
     End Sub
 
     ''' <summary>Runs the print call; gives the text of the one preview it opened (its document as PDF) and closes it.</summary>
-    Private Shared Function TekstPregleda(ByVal poziv As Action) As String
+    Friend Shared Function TekstPregleda(ByVal poziv As Action) As String
         Dim prije = Application.OpenForms.Cast(Of Form)().ToList()
         poziv()
         Dim pregled = Application.OpenForms.Cast(Of Form)().Except(prije).Single()
@@ -52,7 +52,7 @@ Public Class JobsBezMenija2Tests
         IO.File.Delete(fajl & ".pdf")
     End Function
 
-    Private Shared Sub NapustiPolje(ByVal c As Control)
+    Friend Shared Sub NapustiPolje(ByVal c As Control)
         GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
     End Sub
 
