@@ -75,6 +75,7 @@ Partial Public Class classGKDnevni
         Dim dt As New DataTable("Sheme")
         dt.Columns.Add("VM", GetType(Integer))
         dt.Columns.Add("DM", GetType(String))
+        dt.Columns.Add("SH_PARTNER", GetType(String)) : dt.Columns.Add("SH_SHEMA", GetType(String))
         If cacheSchema Is Nothing OrElse cacheSchema.Columns.Count = 0 Then Return dt
         Dim filter As New List(Of String)
         If Vrsta <> -1 Then filter.Add("SH_AKTIVNO = " & Vrsta)
@@ -82,7 +83,7 @@ Partial Public Class classGKDnevni
         dv.RowFilter = String.Join(" AND ", filter)
         dv.Sort = "SH_TEMPLATE"
         For Each r As DataRowView In dv
-            dt.Rows.Add(r("SH_ID"), NullToPrazno(r("SH_TEMPLATE")))
+            dt.Rows.Add(r("SH_ID"), NullToPrazno(r("SH_TEMPLATE")), r("SH_PARTNER"), r("SH_SHEMA"))
         Next
         dv.Dispose()
         Return dt

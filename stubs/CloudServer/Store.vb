@@ -418,6 +418,8 @@ Partial Public Class Store
                 Dim noviKljucevi As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
                 For Each v In podaci
                     For Each t In If(TypeOf v Is DataSet, CType(v, DataSet).Tables.Cast(Of DataTable)().ToArray(), {CType(v, DataTable)})
+                        ' A new ledger line is added under the next id whatever id it carries (the screens' temporary ids repeat).
+                        If porodica = "GKStavke" AndAlso op.Name = "SnimiStavku" AndAlso True.Equals(ulaz("isNew")) AndAlso t.Rows.Count > 0 Then t.Columns(0).ReadOnly = False : t.Rows(0)(0) = -1
                         Dim k = Spoji(ds, t, brojac, noviKljucevi)
                         If id Is Nothing Then id = k
                     Next

@@ -44,7 +44,7 @@ Public Class JobsGKExportTests
         Return poruke
     End Function
 
-    Private Shared Sub Potvrdi(ByVal c As Control)
+    Friend Shared Sub Potvrdi(ByVal c As Control)
         GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {New System.ComponentModel.CancelEventArgs})
     End Sub
 

@@ -278,7 +278,7 @@ Public Class JobsGKTests
     End Sub
 
     ''' <summary>The order type 10 and the accounts 2020 and 4320, saved through the program's own code-list saves.</summary>
-    Private Shared Sub SifreZaNalog()
+    Friend Shared Sub SifreZaNalog()
         classVrsteNaloga.QueueVrsteNaloga(1)
         If classVrsteNaloga.cacheVrsteNaloga.Select("VN = '10'").Length = 0 Then
             Dim vn = classVrsteNaloga.cacheVrsteNaloga.NewRow()
