@@ -124,10 +124,17 @@ Partial Public Class classPolitike
                 Dim skc As DataRow = classCjenovnik.cacheSkladCijene.Rows.Find(New Object() {CInt(Skladiste), sifra})
                 If skc IsNot Nothing Then cijena = NullToNula(skc("SKC_CIJENASA"))
             End If
-            dt.Rows.Add(FMDec(cijena * (1D - popust / 100D), 2), FMDec(cijena, 2), sifra, NullToPrazno(a("ART_BARKOD")), a("ART_NAZIV"), dt.Rows.Count + 1)
+            dt.Rows.Add(FMDec(cijena * (1D - popust / 100D), 2), FMDec(cijena, 2), sifra, BarkodArtikla(sifra), a("ART_NAZIV"), dt.Rows.Count + 1)
         Next
         dv.Dispose()
     End Sub
+
+    ''' <summary>The article's first bar code: the articles' cache has none, they are kept in cacheArtikalBarkodovi (ART_SIFRA, ART_BARKOD).</summary>
+    Private Shared Function BarkodArtikla(ByVal Sifra As String) As String
+        If Not classArtikal.cacheArtikalBarkodovi.Columns.Contains("ART_SIFRA") Then Return String.Empty
+        Dim b As DataRow = classArtikal.cacheArtikalBarkodovi.Select("ART_SIFRA = '" & Sifra.Replace("'", "''") & "'", "ART_BARKOD").FirstOrDefault()
+        Return If(b Is Nothing, String.Empty, NullToPrazno(b("ART_BARKOD")))
+    End Function
 #End Region
 
 #Region "Wizard"

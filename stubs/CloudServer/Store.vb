@@ -197,6 +197,7 @@ Partial Public Class Store
         If op.Contract = "ICloudGK" AndAlso {"SnimiStavku", "PopulateGrid"}.Contains(op.Name) Then porodica = "GKStavke"
         ' The due documents, the compensations and the cessions, from the kept lines (Zatvaranja.vb).
         Dim zatvaranje = Zatvaranja(op, firma, ulaz) : If zatvaranje IsNot Nothing Then Return zatvaranje
+        Dim izvjestaj3 = Izvjestaji3(op, firma, ulaz) : If izvjestaj3 IsNot Nothing Then Return izvjestaj3 ' the closing report of partners' documents (Izvjestaji3.vb)
         ' The answers below come from the kept lines; while none are kept, these operations are answered as any other.
         Dim gk = If(op.Contract = "ICloudGK", Kept(firma, "GKStavke", False), Nothing)
         If gk IsNot Nothing AndAlso gk.Tables.Count > 0 AndAlso gk.Tables(0).Rows.Count > 0 Then
