@@ -1,5 +1,7 @@
 ' Stand-in cloud server: the closing report of partners' documents (GK_ZatvaranjeRacuna: ZatvaranjeReport, the IOS and
-' closing screens), computed from the ledger lines the program posted, as Zatvaranja.vb's due receivables are.
+' closing screens), computed from the ledger lines the program posted, as Zatvaranja.vb's due receivables are; the
+' instalment plans' overview (Fakture_OP_Manager, _Fakture: ALOtplatniPlanoviForm, RMOtplatniIzvjestaj) from the plans
+' Podforme.vb keeps (family OtplatniPlan) and the invoices' headers Roba.vb keeps.
 Imports System.Reflection
 
 Partial Public Class Store
@@ -12,6 +14,7 @@ Partial Public Class Store
     ''' a list naming no quoted code is every partner. DANI is the days from the due day to the day.
     ''' </summary>
     Private Function Izvjestaji3(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        If op.Contract = "ICloudRM" AndAlso (op.Name = "Fakture_OP_Manager" OrElse op.Name = "Fakture_OP_Manager_Fakture") Then Return OtplatniPlanovi(op, firma, ulaz)
         If op.Contract <> "ICloudGK" OrElse op.Name <> "GK_ZatvaranjeRacuna" Then Return Nothing
         Dim desifriraj = GetType(LineWin.colDogadjaji).Assembly.GetType("LineWin.modPomocneFunkcije").GetMethod("DecryptString", BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic)
         Dim poslano = Convert.ToString(ulaz("xNizPartnera"))
@@ -31,6 +34,57 @@ Partial Public Class Store
         Dim odgovor As New DataSet("DTZatvaranje")
         odgovor.Tables.Add(t)
         Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
+    End Function
+
+    ''' <summary>
+    ''' The instalment plans (the report's columns FAKTURA, DATUM, KUPAC "code - name", PRIMALAC, DATDOSP, BRRATE, IZNOS the plan's
+    ''' total, DOSPJELO, PLACENO, RAZLIKA), while any plan is kept (else answered as any other read). _Fakture: one row a plan
+    ''' of an invoice dated in the period, DOSPJELO the instalment, PLACENO the number of instalments, DATDOSP the first
+    ''' instalment's day (the report's captions for this kind); BRRATE and RAZLIKA, which it leaves uncaptioned, empty.
+    ''' Fakture_OP_Manager: the balances on the day: chronologically (isSamoHronoloski) each instalment due in the period
+    ''' (BRRATE its number, DATDOSP its day), else one row an invoice with the instalments due by the day summed (DATDOSP the
+    ''' last of them, BRRATE their count); DOSPJELO what fell due, PLACENO what the plan's lines have paid, RAZLIKA the rest.
+    ''' </summary>
+    Private Function OtplatniPlanovi(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        SyncLock _lock
+            Dim planovi = Kept(firma, "OtplatniPlan", False)
+            If planovi Is Nothing OrElse Not planovi.Tables.Contains("tblOtplatniPlan") OrElse planovi.Tables("tblOtplatniPlan").Rows.Count = 0 Then Return Nothing
+            Dim robno = Kept(firma, "Robno", False)
+            Dim zaglavlja = If(robno IsNot Nothing AndAlso robno.Tables.Contains("tblRMZag"), robno.Tables("tblRMZag").Rows.Cast(Of DataRow)().ToList(), New List(Of DataRow))
+            Dim od = CDate(ulaz("OdDat")).Date, naDan = CDate(ulaz("DoDat_StanjeNaDan")).Date
+            Dim t As New DataTable("Otplate")
+            For Each k In {"FAKTURA", "DATUM", "KUPAC", "PRIMALAC", "DATDOSP", "BRRATE", "IZNOS", "DOSPJELO", "PLACENO", "RAZLIKA"}
+                t.Columns.Add(k, If(k.StartsWith("DAT"), GetType(Date), If(k = "BRRATE", GetType(Integer), If({"FAKTURA", "KUPAC", "PRIMALAC"}.Contains(k), GetType(String), GetType(Decimal)))))
+            Next
+            Dim polje = Function(r As DataRow, k As String) If(r.Table.Columns.Contains(k) AndAlso Not IsDBNull(r(k)), r(k), CObj(DBNull.Value))
+            Dim placeno = Function(r As DataRow) If(IsDBNull(r("FAO_PLACENO")), 0D, CDec(r("FAO_PLACENO")))
+            For Each plan In planovi.Tables("tblOtplatniPlan").Rows.Cast(Of DataRow)().GroupBy(Function(r) CInt(r("RMZ_ID")))
+                Dim z = zaglavlja.FirstOrDefault(Function(r) Convert.ToString(r("RMZ_ID")) = CStr(plan.Key))
+                If z Is Nothing Then Continue For
+                Dim rate = plan.OrderBy(Function(r) CInt(r("FAO_RBR"))).ToList()
+                Dim partner = Convert.ToString(polje(z, "RMZ_PARTNER"))
+                Dim glava = New Object() {polje(z, "RMZ_DOK"), polje(z, "RMZ_DATDOK"), partner & " - " & NazivPartnera(firma, partner), polje(z, "RMZ_PRIMALACOPIS")}
+                Dim ukupno = rate.Sum(Function(r) CDec(r("FAO_RATA")))
+                If op.Name = "Fakture_OP_Manager_Fakture" Then
+                    Dim datum = polje(z, "RMZ_DATDOK")
+                    If IsDBNull(datum) OrElse CDate(datum).Date < od OrElse CDate(datum).Date > naDan Then Continue For
+                    t.Rows.Add(glava.Concat({rate(0)("FAO_DATUM"), DBNull.Value, ukupno, rate(0)("FAO_RATA"), CDec(rate.Count), DBNull.Value}).ToArray())
+                ElseIf CBool(ulaz("isSamoHronoloski")) Then
+                    For Each r In rate.Where(Function(x) CDate(x("FAO_DATUM")).Date >= od AndAlso CDate(x("FAO_DATUM")).Date <= naDan)
+                        t.Rows.Add(glava.Concat({r("FAO_DATUM"), r("FAO_RBR"), ukupno, r("FAO_RATA"), placeno(r), CDec(r("FAO_RATA")) - placeno(r)}).ToArray())
+                    Next
+                Else
+                    Dim dospjele = rate.Where(Function(x) CDate(x("FAO_DATUM")).Date <= naDan).ToList()
+                    If dospjele.Count = 0 Then Continue For
+                    Dim dospjelo = dospjele.Sum(Function(r) CDec(r("FAO_RATA")))
+                    Dim uplaceno = rate.Sum(Function(r) placeno(r))
+                    t.Rows.Add(glava.Concat({dospjele.Last()("FAO_DATUM"), dospjele.Count, ukupno, dospjelo, uplaceno, dospjelo - uplaceno}).ToArray())
+                End If
+            Next
+            Dim odgovor As New DataSet("Otplate")
+            odgovor.Tables.Add(t)
+            Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
+        End SyncLock
     End Function
 
 End Class

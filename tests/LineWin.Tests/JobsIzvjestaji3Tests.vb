@@ -88,4 +88,87 @@ Public Class JobsIzvjestaji3Tests
         End Using
     End Sub
 
+    ' The instalment plans' overview (ALOtplatniPlanovi -> ALOtplatniPlanoviForm, RMOtplatniIzvjestaj) of two invoices to K1
+    ' (A1 3 x 10 and 1 x 10) whose plans were made on the invoice screen (cm_OtplatniPlan -> FaktureOtplatniForm): 35.10
+    ' in 3 instalments from a month ago, 11.70 in 2 from next month. A period without its start shows nothing (print stays
+    ' off); by invoice the print lists both plans' instalment (11.70, 5.85) and total; the balances on today list the
+    ' first invoice's two instalments due (23.40), not the second's.
+    <Fact>
+    Public Sub InstalmentPlansOverviewPrintsTheInvoicesPlans()
+        server.Stop()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, JobsKnjizenjeTests.Podaci(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+        Dim staroPRO = GL_PRO
+        GL_PRO = 1
+        Try
+            JobsKnjizenjeTests.Sifre()
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim fak = JobsKnjizenjeTests.Fakture(f)
+                For Each kolicina In {3D, 1D}
+                    Klik(fak.btnNovoZaglavlje)
+                    JobsKnjizenjeTests.Odgovori(Sub()
+                                                    JobsKnjizenjeTests.Unesi(fak.txtKupac, "K1")
+                                                    JobsKnjizenjeTests.Unesi(fak.txtKontoPar, "2110")
+                                                    JobsKnjizenjeTests.Unesi(fak.txtObrJed, "1")
+                                                    Klik(fak.btnSnimiZag)
+                                                End Sub)
+                    Assert.True(SacekajDok(Function() fak.GVZag.RowCount = If(kolicina = 3D, 1, 2) AndAlso CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID)) > 0))
+                    Klik(fak.btnNovaStavka)
+                    JobsKnjizenjeTests.Odgovori(Sub()
+                                                    JobsKnjizenjeTests.Unesi(fak.txtSifra, "A1")
+                                                    Assert.True(SacekajDok(Function() IsNumeric(fak.lblSkladRaspolozivo.Text)))
+                                                    fak.ceKolicina.EditValue = kolicina
+                                                    JobsKnjizenjeTests.Unesi(fak.ceKolicina, CStr(kolicina))
+                                                    fak.ceVPC.EditValue = 10D
+                                                    JobsKnjizenjeTests.Unesi(fak.ceVPC, "10")
+                                                End Sub)
+                    JobsKnjizenjeTests.Odgovori(Sub() Klik(fak.btnSnimiSta))
+                    Assert.True(SacekajStavke(fak.GVSta) AndAlso fak.GVSta.RowCount > 0)
+                    Klik(fak.btnOtkaziSta)
+                    Sacekaj(10)
+                Next
+                ZatvoriPoruke(Sub() fak.Close())
+                ' The reopened invoices (35.10 and 11.70 with tax) each get their plan.
+                fak = JobsKnjizenjeTests.Fakture(f)
+                Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 2))
+                Dim brojevi As New List(Of String)
+                For Each par In {Tuple.Create(35.1D, 3, -1), Tuple.Create(11.7D, 2, 1)}
+                    fak.GVZag.FocusedRowHandle = Enumerable.Range(0, 2).Single(Function(i) CDec(fak.GVZag.GetRowCellValue(i, fak.colMPV)) = par.Item1)
+                    brojevi.Add(CStr(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_DOK)))
+                    Assert.Equal(0, ZatvoriPoruke(Sub() fak.cm_OtplatniPlan.PerformClick()))
+                    Dim plan = Application.OpenForms.OfType(Of FaktureOtplatniForm)().Single()
+                    Assert.Equal(FormatNumber(par.Item1, 2), plan.txtMPV.Text)
+                    plan.txtBrojRata.Text = CStr(par.Item2)
+                    plan.deDatumPrveRate.EditValue = Today.AddMonths(par.Item3)
+                    Assert.Equal(0, ZatvoriPoruke(Sub() Klik(plan.btnKreiraj)))
+                    Assert.Equal(par.Item2, plan.GView.RowCount)
+                    plan.Close()
+                Next
+                ZatvoriPoruke(Sub() fak.Close())
+                Dim o = JobsFUPlaTests.Pokreni(Of ALOtplatniPlanoviForm)(f, f.rpALATI, f.ALOtplatniPlanovi)
+                o.deOdDatum.EditValue = Nothing
+                Klik(o.btnPrikazi)
+                Assert.False(o.btnPrintaj.Enabled)
+                o.deOdDatum.EditValue = Today.AddMonths(-2)
+                o.rgVrsta.EditValue = 1S
+                Klik(o.btnPrikazi)
+                Assert.Equal(2, o.GView.RowCount)
+                Dim tekst = JobsBezMenija2Tests.TekstPregleda(Sub() Klik(o.btnPrintaj))
+                For Each s In {brojevi(0), brojevi(1), "Kupac d.o.o.", "Iznos rate", Iznos(35.1D), Iznos(11.7D), Iznos(5.85D)}
+                    Assert.Contains(s, tekst)
+                Next
+                o.rgVrsta.EditValue = 0S
+                o.ceSamoHronoloski.Checked = False
+                Klik(o.btnPrikazi)
+                tekst = JobsBezMenija2Tests.TekstPregleda(Sub() Klik(o.btnPrintaj))
+                Assert.Contains(brojevi(0), tekst) : Assert.Contains(Iznos(23.4D), tekst)
+                Assert.DoesNotContain(brojevi(1), tekst) : Assert.DoesNotContain(Iznos(5.85D), tekst)
+                o.Close()
+            End Using
+        Finally
+            GL_PRO = staroPRO
+        End Try
+    End Sub
+
 End Class
