@@ -1,7 +1,8 @@
 ' Stand-in cloud server: the closing report of partners' documents (GK_ZatvaranjeRacuna: ZatvaranjeReport, the IOS and
 ' closing screens), computed from the ledger lines the program posted, as Zatvaranja.vb's due receivables are; the
 ' instalment plans' overview (Fakture_OP_Manager, _Fakture: ALOtplatniPlanoviForm, RMOtplatniIzvjestaj) from the plans
-' Podforme.vb keeps (family OtplatniPlan) and the invoices' headers Roba.vb keeps.
+' Podforme.vb keeps (family OtplatniPlan) and the invoices' headers Roba.vb keeps; the promotion's labels
+' (PrintReports_LabeleAkcijske) from the articles the program sends.
 Imports System.Reflection
 
 Partial Public Class Store
@@ -14,6 +15,7 @@ Partial Public Class Store
     ''' a list naming no quoted code is every partner. DANI is the days from the due day to the day.
     ''' </summary>
     Private Function Izvjestaji3(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        If op.Contract = "ICloudRMServisi2" AndAlso op.Name = "PrintReports_LabeleAkcijske" Then Return LabeleAkcijske(firma, ulaz)
         If op.Contract = "ICloudRM" AndAlso (op.Name = "Fakture_OP_Manager" OrElse op.Name = "Fakture_OP_Manager_Fakture") Then Return OtplatniPlanovi(op, firma, ulaz)
         If op.Contract <> "ICloudGK" OrElse op.Name <> "GK_ZatvaranjeRacuna" Then Return Nothing
         Dim desifriraj = GetType(LineWin.colDogadjaji).Assembly.GetType("LineWin.modPomocneFunkcije").GetMethod("DecryptString", BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic)
@@ -85,6 +87,38 @@ Partial Public Class Store
             odgovor.Tables.Add(t)
             Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
         End SyncLock
+    End Function
+
+    ''' <summary>
+    ''' PrintReports_LabeleAkcijske (RMLabelePopustReport, RMLabelePopust2x4): one label a row of the promotion's articles the
+    ''' program sends (DTAkcija: SIFRA, NAZIV, BARKOD, RCIJENA the regular, ACIJENA the promotion price), in the reports'
+    ''' table AkcijskeLabeleDT: SIFRA, NAZIV, BARKOD as sent, KATBR and JM of the kept article, MPC the regular price and VPC
+    ''' the promotion's (the 2x4 label shows the sent MPC beside VPC as the cash price), POPUSTPOS the discount between them;
+    ''' TKM, EVIDBROJ, PR_NAZIV, GRUPANAZIV, OPISARTIKLA, OJ_NAZIV empty (what they hold is named nowhere).
+    ''' </summary>
+    Private Function LabeleAkcijske(firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        Dim t As New DataTable("AkcijskeLabeleDT")
+        For Each k In {"SIFRA", "NAZIV", "BARKOD", "KATBR", "JM", "MPC", "VPC", "POPUSTPOS", "TKM", "EVIDBROJ", "PR_NAZIV", "GRUPANAZIV", "OPISARTIKLA", "OJ_NAZIV"}
+            t.Columns.Add(k, If({"MPC", "VPC", "POPUSTPOS"}.Contains(k), GetType(Decimal), GetType(String)))
+        Next
+        Dim poslano = TryCast(ulaz("DSSource"), DataSet)
+        SyncLock _lock
+            Dim artikli = Kept(firma, "Artikli", False)
+            Dim artikal = Function(sifra As String) If(artikli Is Nothing OrElse artikli.Tables.Count = 0 OrElse Not artikli.Tables(0).Columns.Contains("ART_SIFRA"), Nothing,
+                                                        artikli.Tables(0).Rows.Cast(Of DataRow)().FirstOrDefault(Function(a) Convert.ToString(a("ART_SIFRA")) = sifra))
+            Dim polje = Function(a As DataRow, k As String) If(a Is Nothing OrElse Not a.Table.Columns.Contains(k), "", Convert.ToString(a(k)))
+            If poslano IsNot Nothing AndAlso poslano.Tables.Count > 0 Then
+                For Each r As DataRow In poslano.Tables(0).Rows
+                    Dim sifra = Convert.ToString(r("SIFRA"))
+                    Dim a = artikal(sifra)
+                    Dim redovna = If(IsDBNull(r("RCIJENA")), 0D, CDec(r("RCIJENA"))), akcijska = If(IsDBNull(r("ACIJENA")), 0D, CDec(r("ACIJENA")))
+                    t.Rows.Add(sifra, r("NAZIV"), r("BARKOD"), polje(a, "ART_KATBR"), polje(a, "ART_JM"), redovna, akcijska, If(redovna = 0D, 0D, Math.Round((1D - akcijska / redovna) * 100D, 2)))
+                Next
+            End If
+        End SyncLock
+        Dim odgovor As New DataSet("Izvjestaji1")
+        odgovor.Tables.Add(t)
+        Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
     End Function
 
 End Class

@@ -52,38 +52,68 @@ Public Class JobsIzvjestaji3Tests
         End Using
     End Sub
 
-    ' The promotion decision of the policies (SIFPoslovnePolitike -> PolitikeForm, its menu's cm_OdlukaAkcija*,
-    ' RMAkcijaOdlukaReport): a nameless policy is refused; "Zimska akcija" saved for A1 (10 % retail) and for A2 (20 %) in
-    ' warehouse 1: by name the decision lists both with their regular and promotion prices (11.70 -> 10.53, 5.85 -> 4.68),
-    ' by the focused policy's id A1's alone.
-    <Fact>
-    Public Sub PromotionDecisionListsThePolicysArticlesAndPrices()
+    ''' <summary>
+    ''' The policies' screen (SIFPoslovnePolitike -> PolitikeForm) with "Zimska akcija" saved for A1 (10 % retail) and for A2
+    ''' (20 %) in warehouse 1 (JobsAlatiTests' seed: A1 11.70, A2 5.85 there), A1's focused; a nameless policy is refused first.
+    ''' </summary>
+    Private Function Akcija(ByVal f As MainForm) As PolitikeForm
         server.Stop()
         server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, JobsAlatiTests.Podaci(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
         server.Start()
         JobsAlatiTests.Sifre()
         classPolitike.QueuePolitike_Stream(1)
+        Dim p = JobsAlatiTests.Pokreni(Of PolitikeForm)(f, f.rpSIF, f.SIFPoslovnePolitike)
+        Klik(p.btnNovi)
+        Assert.Equal(1, ZatvoriPoruke(Sub() Klik(p.btnSnimi)))
+        For Each pol In {({"A1", "10"}), ({"A2", "20"})}
+            Klik(p.btnNovi)
+            p.POL_NAZIV_2.Text = "Zimska akcija"
+            p.POL_SIFRA_2.EditValue = pol(0)
+            p.POL_SKLADISTE_2.EditValue = 1
+            p.POL_MP_2.EditValue = CDec(pol(1))
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(p.btnSnimi)))
+        Next
+        Assert.Equal(2, p.GView.RowCount)
+        p.GView.FocusedRowHandle = Enumerable.Range(0, p.GView.RowCount).Single(Function(i) classPolitike.cachePolitike.Rows.Find(p.GView.GetRowCellValue(i, p.colPolitikaID))("POL_SIFRA").ToString() = "A1")
+        Return p
+    End Function
+
+    ' The promotion decision of the policies (their menu's cm_OdlukaAkcija*, RMAkcijaOdlukaReport): by name it lists both
+    ' articles with their regular and promotion prices (11.70 -> 10.53, 5.85 -> 4.68), by the focused policy's id A1's alone.
+    <Fact>
+    Public Sub PromotionDecisionListsThePolicysArticlesAndPrices()
         Using f As New MainForm
             Dim h = f.Handle
-            Dim p = JobsAlatiTests.Pokreni(Of PolitikeForm)(f, f.rpSIF, f.SIFPoslovnePolitike)
-            Klik(p.btnNovi)
-            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(p.btnSnimi)))
-            For Each pol In {({"A1", "10"}), ({"A2", "20"})}
-                Klik(p.btnNovi)
-                p.POL_NAZIV_2.Text = "Zimska akcija"
-                p.POL_SIFRA_2.EditValue = pol(0)
-                p.POL_SKLADISTE_2.EditValue = 1
-                p.POL_MP_2.EditValue = CDec(pol(1))
-                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(p.btnSnimi)))
-            Next
-            Assert.Equal(2, p.GView.RowCount)
-            p.GView.FocusedRowHandle = Enumerable.Range(0, p.GView.RowCount).Single(Function(i) classPolitike.cachePolitike.Rows.Find(p.GView.GetRowCellValue(i, p.colPolitikaID))("POL_SIFRA").ToString() = "A1")
+            Dim p = Akcija(f)
             Dim tekst = JobsBezMenija2Tests.TekstPregleda(Sub() p.cm_OdlukaAkcijaNaziv.PerformClick())
             For Each s In {"Mlijeko", "Hljeb", Iznos(11.7D), Iznos(10.53D), Iznos(5.85D), Iznos(4.68D)}
                 Assert.Contains(s, tekst)
             Next
             tekst = JobsBezMenija2Tests.TekstPregleda(Sub() p.cm_OdlukaAkcija.PerformClick())
             Assert.Contains("Mlijeko", tekst) : Assert.Contains(Iznos(10.53D), tekst) : Assert.DoesNotContain("Hljeb", tekst)
+            Klik(p.btnIzlaz)
+        End Using
+    End Sub
+
+    ' The promotion's labels (cm_AkcijskeLabele* -> RMLabelePopustReport, cm_AkcijeLabele2x4* -> RMLabelePopust2x4, the
+    ' stand-in's PrintReports_LabeleAkcijske): by name a label for each article with its code, regular and promotion price,
+    ' the 2x4 one with its cash-price caption; by the focused policy's id A1's alone.
+    <Fact>
+    Public Sub PromotionLabelsShowThePolicysArticlesAndPrices()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim p = Akcija(f)
+            For Each stavka In {p.cm_AkcijskeLabeleNaziv, p.cm_AkcijeLabele2x4Naziv}
+                Dim tekst = JobsBezMenija2Tests.TekstPregleda(Sub() stavka.PerformClick())
+                For Each s In {"Mlijeko", "Hljeb", "A1", "A2", Iznos(11.7D), Iznos(10.53D), Iznos(5.85D), Iznos(4.68D)}
+                    Assert.Contains(s, tekst)
+                Next
+                Assert.Equal(stavka Is p.cm_AkcijeLabele2x4Naziv, tekst.Contains("Cijena za gotovinsko"))
+            Next
+            For Each stavka In {p.cm_AkcijskeLabele, p.cm_AkcijeLabele2x4}
+                Dim tekst = JobsBezMenija2Tests.TekstPregleda(Sub() stavka.PerformClick())
+                Assert.Contains("Mlijeko", tekst) : Assert.Contains(Iznos(10.53D), tekst) : Assert.DoesNotContain("Hljeb", tekst)
+            Next
             Klik(p.btnIzlaz)
         End Using
     End Sub
