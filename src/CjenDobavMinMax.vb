@@ -8,9 +8,10 @@ Public Class CjenDobavMinMax
     Private myOldVrijednost As Decimal = 0
 
     ''' <summary>
-    ''' The grid's table is cleared and disposed when the dialog closes.
+    ''' The grid's table is cleared and disposed when the dialog goes (disposed by its caller's Using): under Mono the
+    ''' save button's DialogResult closes the form (FormClosing) before its Click runs, so a clear on closing sent an empty table.
     ''' </summary>
-    Private Sub CjenDobavMinMax_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub CjenDobavMinMax_FormClosing(sender As Object, e As EventArgs) Handles MyBase.Disposed
         If dtMinMax IsNot Nothing Then
             dtMinMax.Clear()
             dtMinMax.Dispose()
