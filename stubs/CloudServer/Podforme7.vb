@@ -3,7 +3,8 @@
 ' (Refresh_SkladCijene_PripremniCjenovnik_Aktivni, the warehouse sent as Dobav): its kept active prices (family
 ' SkladCijene_Stream) with each article's name, unit and catalogue number, zipped as table tblSkladCijene_P; the
 ' min/max save (CD_PostavljanjeMinMax): each row's MINIMUM and MAXIMUM kept as SKC_MINKOL/SKC_MAXKOL of that warehouse's
-' price of the article (SKLADISTE, SIFRA).
+' price of the article (SKLADISTE, SIFRA); the labels of chosen articles (PrintReports_Labele, the labels' dialog
+' RMLabeleUpitnaForm with a list of articles): each article's name, unit, packing and prices in the warehouse.
 Partial Public Class Store
 
     ''' <summary>The answer of one of the operations above, or Nothing for any other operation.</summary>
@@ -46,6 +47,29 @@ Partial Public Class Store
                 End SyncLock
                 Dim ds As New DataSet("MinMax") : ds.Tables.Add(minMax.Copy())
                 Return New Dictionary(Of String, Object) From {{"", Napravi(op.ReturnType, "Result", ds, VrstaOperacije.Snimanje, Nothing)}}
+            Case "PrintReports_Labele"
+                ' The labels of the chosen articles (the DT sent: SKC_SIFRA and the article's till PLU): one row each in
+                ' RobnoTablica, the article's name, unit and packing and its wholesale and retail price in the warehouse
+                ' sent (Sklad); no document, so no number, quantities or barcode.
+                Dim t As New DataTable("RobnoTablica")
+                For Each k In {"RMS_SIFRA", "RMZ_DOK", "RMZ_TKM", "ART_NAZIV", "ART_JM", "RMS_UNESENIBARKOD", "ART_PAKOVANJE", "ART_POS_PLUKASE", "RMS_VPC", "RMS_MPC", "RMS_ULAZ", "RMS_IZLAZ", "RMS_ZAVISNI_NIV"}
+                    t.Columns.Add(k, If(k.StartsWith("RMS_") AndAlso k <> "RMS_SIFRA" AndAlso k <> "RMS_UNESENIBARKOD" OrElse k = "ART_PAKOVANJE", GetType(Decimal), If(k = "ART_POS_PLUKASE", GetType(Integer), GetType(String))))
+                Next
+                Dim izvor = CType(ulaz("DSSource"), DataSet)
+                SyncLock _lock
+                    Dim artikli = Redovi(Kept(firma, "Artikli", False))
+                    Dim cijene = Redovi(Kept(firma, "SkladCijene_Stream", False))
+                    For Each r As DataRow In If(izvor Is Nothing OrElse izvor.Tables.Count = 0, New List(Of DataRow), izvor.Tables(0).Rows.Cast(Of DataRow)().ToList())
+                        Dim a = artikli.FirstOrDefault(Function(x) s(x("ART_SIFRA")) = s(r("SKC_SIFRA")))
+                        Dim c = cijene.FirstOrDefault(Function(x) s(x("SKC_SKLADISTE")) = s(ulaz("Sklad")) AndAlso s(x("SKC_SIFRA")) = s(r("SKC_SIFRA")))
+                        If a Is Nothing OrElse c Is Nothing Then Continue For
+                        Dim broj = Function(v As Object) If(IsDBNull(v) OrElse s(v) = "", 0D, CDec(v))
+                        Dim pak = If(a.Table.Columns.Contains("ART_PAKOVANJE"), broj(a("ART_PAKOVANJE")), 0D)
+                        t.Rows.Add(a("ART_SIFRA"), " ", " ", a("ART_NAZIV"), a("ART_JM"), "", If(pak = 0D, 1D, pak), r("PLU"), broj(c("SKC_CIJENABEZ")), broj(c("SKC_CIJENASA")), 0D, 0D, 0D)
+                    Next
+                End SyncLock
+                Dim ds As New DataSet("RMIzvjestaji1") : ds.Tables.Add(t)
+                Return New Dictionary(Of String, Object) From {{"", ds}, {"sMessage", ""}}
         End Select
         Return Nothing
     End Function

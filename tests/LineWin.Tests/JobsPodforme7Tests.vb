@@ -74,7 +74,9 @@ Public Class JobsPodforme7Tests
     End Sub
 
     ' VP price list -> option 13 -> CjenovnikLabeleForm of warehouse 1: A2 added, then all the rest (A1); the remove with
-    ' nothing on the print list does nothing; the print hands the chosen lines to the labels' dialog (RMLabeleUpitnaForm).
+    ' nothing on the print list does nothing; the print hands the chosen lines to the labels' dialog (RMLabeleUpitnaForm),
+    ' whose first layout (3x7), with the discount left empty (taken as 0), previews both articles' labels; the chosen
+    ' layout is kept in the firm's settings when the dialog closes.
     <Fact>
     Public Sub PriceListLabelsHandTheChosenArticlesToTheLabelsDialog()
         JobsAlatiTests.Sifre()
@@ -104,12 +106,20 @@ Public Class JobsPodforme7Tests
                 Assert.Equal(0, l.GView.RowCount)
                 Assert.Equal(2, l.GVPrint.RowCount)
                 Dim predano As DataTable = Nothing
+                Dim tekst = ""
                 JobsServisTests.UDijalogu(Of RMLabeleUpitnaForm)(Sub() Klik(l.btnPrintaj),
                                                                Sub(u)
                                                                    predano = u.myDT
                                                                    Assert.Equal(1S, u.mySklad)
+                                                                   u.rgLabele.SelectedIndex = 0
+                                                                   u.cePopustPos.EditValue = Nothing
+                                                                   tekst = JobsBezMenija2Tests.TekstPregleda(Sub() Klik(u.btnPrint))
+                                                                   Assert.Equal(0D, u.cePopustPos.EditValue)
                                                                    u.Close()
                                                                End Sub)
+                Assert.Equal("0", FirmaSettings(FirmaSettingsEnum.LabeleUpitnaTipLabele.ToString).Value1)
+                Assert.Contains("Hljeb", tekst)
+                Assert.Contains("Mlijeko", tekst)
                 Assert.Equal({"A2 Hljeb 5 1 102", "A1 Mlijeko 10 1 101"}, predano.Rows.Cast(Of DataRow)().Select(Function(r) r("SKC_SIFRA") & " " & r("ART_NAZIV") & " " & CDec(r("SKC_CIJENA")).ToString("0.##") & " " & r("KOL") & " " & r("PLU")))
                 l.Close()
                 ZatvoriPoruke(Sub() c.Close())
