@@ -73,8 +73,25 @@ Public Class JobsPodforme7Tests
         End Try
     End Sub
 
+    ''' <summary>Runs the call; the save dialog it opens gets the path in its file name box and its Save button, as a person saves.</summary>
+    Private Shared Sub Sacuvaj(ByVal putanja As String, ByVal poziv As Action)
+        Dim svi As Func(Of Control, IEnumerable(Of Control)) = Function(c) c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(svi(x)))
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim m = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal)
+                                   If m Is Nothing Then Exit Sub
+                                   t.Stop()
+                                   svi(m).OfType(Of ComboBox)().First(Function(x) x.DropDownStyle = ComboBoxStyle.DropDown).Text = putanja
+                                   svi(m).OfType(Of Button)().First(Function(x) x.Text.Replace("&", "") = "Save").PerformClick()
+                               End Sub
+            t.Start()
+            poziv()
+            t.Stop()
+        End Using
+    End Sub
+
     ' VP price list -> option 13 -> CjenovnikLabeleForm of warehouse 1: A2 added, then all the rest (A1); the remove with
-    ' nothing on the print list does nothing; the print hands the chosen lines to the labels' dialog (RMLabeleUpitnaForm),
+    ' nothing on the print list does nothing; the declarations' CSV has both; the print hands the chosen lines to the labels' dialog (RMLabeleUpitnaForm),
     ' whose first layout (3x7), with the discount left empty (taken as 0), previews both articles' labels; the chosen
     ' layout is kept in the firm's settings when the dialog closes.
     <Fact>
@@ -89,6 +106,8 @@ Public Class JobsPodforme7Tests
             End Using
         Next
         classArtikal.QueueArtikli(1)
+        ' The article groups, as the program's start loads them (the declarations name each article's group).
+        classArtikliKategorije.QueueGrupeArtikala(1)
         Dim robno = GL_ROBNO
         GL_ROBNO = 1
         Try
@@ -105,6 +124,12 @@ Public Class JobsPodforme7Tests
                 Klik(l.btnAll)
                 Assert.Equal(0, l.GView.RowCount)
                 Assert.Equal(2, l.GVPrint.RowCount)
+                ' The declarations' CSV of the print list (one line per article, saved where the save dialog is pointed).
+                Dim fajl = Path.Combine(Path.GetTempPath(), "Deklaracije_" & Guid.NewGuid().ToString("N") & ".csv")
+                Sacuvaj(fajl, Sub() Klik(l.btnCSV))
+                Dim linije = File.ReadAllLines(fajl, Text.Encoding.Unicode)
+                Assert.Equal({"A2;Hljeb", "A1;Mlijeko"}, linije.Select(Function(x) String.Join(";", x.Split(";"c).Take(2))))
+                File.Delete(fajl)
                 Dim predano As DataTable = Nothing
                 Dim tekst = ""
                 JobsServisTests.UDijalogu(Of RMLabeleUpitnaForm)(Sub() Klik(l.btnPrintaj),
