@@ -1,0 +1,121 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports LineWin
+
+' Sub-dialogs reached only from other screens (issue "Every job works"), eighth part: the FEFO book's global change of
+' expiry dates and daily control (KnjigaRokovaForm), ... The host is opened from its ribbon item, the dialog from the
+' host's own control; seeds and screen helpers are the siblings' (JobsAlatiTests ...), called, not copied.
+Public Class JobsPodforme8Tests
+    Implements IDisposable
+
+    Private server As CloudServer.Server
+
+    Public Sub New()
+        Prijavi()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, JobsAlatiTests.Podaci(), IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        server.Stop()
+    End Sub
+
+    ''' <summary>The AL page's code lists and a wholesale invoice (A1 2, A2 3) of today, as the FEFO book's test makes them;
+    ''' A1 and A2 with a shelf life (the global change offers only such articles); the book opened on its month.</summary>
+    Private Shared Function KnjigaSFakturom(ByVal f As MainForm) As KnjigaRokovaForm
+        JobsAlatiTests.Sifre()
+        For Each sifra In {"A1", "A2"}
+            Dim r = classArtikal.cacheArtikli.Rows.Find(sifra)
+            r("ART_DANITRAJANJA") = 30
+            Using c As New classArtikal
+                c.Snimi(r)
+            End Using
+        Next
+        classArtikal.QueueArtikli(1)
+        JobsAlatiTests.Faktura(f)
+        Dim k = JobsAlatiTests.Pokreni(Of KnjigaRokovaForm)(f, f.rpALATI, f.btnALKnjigaRokova)
+        Assert.Equal(2, k.GVSTA.RowCount)
+        Return k
+    End Function
+
+    Private Shared Function Rok(ByVal v As Object) As Date?
+        Return If(NullToPrazno(v) = "", CType(Nothing, Date?), CDate(v).Date)
+    End Function
+
+    <Fact>
+    Public Sub FefoBookChangesTheExpiryOfTheChosenArticlesLinesAndWarnsOfEmptyFields()
+        Dim staro = GL_PRO
+        GL_PRO = 1
+        Try
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim k = KnjigaSFakturom(f)
+                k.cboOpcije.EditValue = 2S
+                Dim p = Application.OpenForms.OfType(Of KnjigaRokovaProjena)().Single()
+                Assert.Equal({"A1", "A2"}, CType(p.cboSifra.Properties.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("ART_SIFRA"))).OrderBy(Function(x) x))
+                ' Only the article given: the warning of the empty fields, the window stays.
+                p.cboSifra.EditValue = "A1"
+                Assert.Equal(1, ZatvoriPoruke(Sub() Klik(p.btnPromjeni)))
+                Assert.False(p.IsDisposed)
+                Dim novi = New Date(Today.Year + 1, 3, 31)
+                p.deURok.EditValue = novi
+                p.cboSkladiste.EditValue = 1
+                p.deOdDatumaDokumenta.EditValue = Today.AddDays(-1)
+                p.deDoDatumaDokumenta.EditValue = Today.AddDays(1)
+                p.txtOdBrojaDokumenta.Text = "1"
+                p.txtDoBrojaDokumenta.Text = "5"
+                Dim poruke = JobsAlatiTests.TekstoviPoruka(Sub() Klik(p.btnPromjeni))
+                Assert.Equal(1, poruke.Count)
+                Assert.Contains("Promjenjeno 1 zapisa.", poruke(0))
+                Assert.True(p.IsDisposed)
+                ' The book, refreshed by the change: A1's line has the new expiry, A2's none.
+                Assert.Equal(novi, Rok(k.GVSTA.GetRowCellValue(k.GVSTA.LocateByValue(0, k.colSTASIFRA, "A1"), k.colSTAROK)).Value)
+                Assert.Null(Rok(k.GVSTA.GetRowCellValue(k.GVSTA.LocateByValue(0, k.colSTASIFRA, "A2"), k.colSTAROK)))
+                k.Close()
+            End Using
+        Finally
+            GL_PRO = staro
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub FefoDailyControlMarksTheDaysLinesWithoutExpiryAndSetsOne()
+        Dim staro = GL_PRO
+        GL_PRO = 1
+        Try
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim k = KnjigaSFakturom(f)
+                ' A1's line gets an expiry in the book (as the FEFO book's test sets it).
+                k.GVSTA.FocusedRowHandle = k.GVSTA.LocateByValue(0, k.colSTASIFRA, "A1")
+                Klik(k.cmdModify)
+                Dim s = Application.OpenForms.OfType(Of KnjigaRokovaSingle)().Single()
+                s.dtRok.EditValue = Today.AddDays(20)
+                Klik(s.btnSnimi)
+                Klik(k.cmdDnevnaKontrola)
+                Dim d = Application.OpenForms.OfType(Of DnevnaKontrolaRokova)().Single()
+                Dim status = Function() Enumerable.Range(0, d.GVFAZ.RowCount).ToDictionary(Function(i) CStr(d.GVFAZ.GetRowCellValue(i, d.colRMS_SIFRA)), Function(i) CStr(d.GVFAZ.GetRowCellValue(i, d.colSTATUS)))
+                Assert.Equal(2, d.GVFAZ.RowCount)
+                Assert.Equal("OK", status()("A1"))
+                Assert.Equal("X", status()("A2"))
+                ' The line without an expiry gets one from the control's own editor.
+                d.GVFAZ.FocusedRowHandle = d.GVFAZ.LocateByValue(0, d.colRMS_SIFRA, "A2")
+                Klik(d.cmdModify)
+                s = Application.OpenForms.OfType(Of KnjigaRokovaSingle)().Single(Function(x) Not x.IsDisposed)
+                s.dtRok.EditValue = Today.AddDays(40)
+                Klik(s.btnSnimi)
+                Assert.Equal(Today.AddDays(40), Rok(d.GVFAZ.GetFocusedRowCellValue(d.colRMS_ROK)).Value)
+                d.Close()
+                ' Opened again: both of the day's lines are in order.
+                Klik(k.cmdDnevnaKontrola)
+                d = Application.OpenForms.OfType(Of DnevnaKontrolaRokova)().Single(Function(x) Not x.IsDisposed)
+                Assert.Equal({"OK", "OK"}, status().Values)
+                d.Close()
+                k.Close()
+            End Using
+        Finally
+            GL_PRO = staro
+        End Try
+    End Sub
+
+End Class
