@@ -3,6 +3,7 @@
 ' lines (Roba.vb) of the article, warehouse, document dates and numbers sent, whose expiry (RMS_ROK) is the one sent
 ' (IzRoka; any when it is empty), get the new expiry (uRok); iCount gives how many. Its daily control
 ' (DnevnaKontrolaRokova, ROK_DnevnaKontrola): the lines of the kept documents of the day sent, with their expiry.
+' The construction offer's dynamic plan (BuildDinPlanForm, CloudBuild DinPlan_PopulateSC): the offer's kept dated lines.
 Partial Public Class Store
 
     ''' <summary>The answer of one of the operations above, or Nothing for any other operation.</summary>
@@ -60,6 +61,26 @@ Partial Public Class Store
                 End SyncLock
                 Dim ds As New DataSet(op.Name) : ds.Tables.Add(t)
                 Return New Dictionary(Of String, Object) From {{"", ds}}
+            Case "DinPlan_PopulateSC"
+                ' The construction offer's dynamic plan (BuildDinPlanForm): the offer's kept lines (family PonudeSta, seeded: the
+                ' contract has no save of a line) that have a start and an end, each its own resource; the captions are the line's
+                ' name; MINMAX the plan's first start and last end.
+                Dim t As New DataTable("DinPlan")
+                For Each k In {"StavkaID", "Din_Pocetak", "Din_Kraj", "AppCaption", "ResCaption", "Boja", "MyOpis"}
+                    t.Columns.Add(k, If(k.StartsWith("Din_"), GetType(Date), If(k = "StavkaID" OrElse k = "Boja", GetType(Integer), GetType(String))))
+                Next
+                SyncLock _lock
+                    Dim sta = Kept(firma, "PonudeSta", False)
+                    For Each r In If(sta Is Nothing OrElse sta.Tables.Count = 0, New List(Of DataRow), sta.Tables(0).Rows.Cast(Of DataRow)().ToList())
+                        If s(r("PonudaID")) <> s(ulaz("PonudaID")) OrElse Not dan(r("Din_Pocetak")).HasValue OrElse Not dan(r("Din_Kraj")).HasValue Then Continue For
+                        t.Rows.Add(r("StavkaID"), dan(r("Din_Pocetak")).Value, dan(r("Din_Kraj")).Value, r("Naziv"), r("Naziv"), 0, r("Naziv"))
+                    Next
+                End SyncLock
+                Dim ds As New DataSet(op.Name) : ds.Tables.Add(t)
+                Dim mm = ds.Tables.Add("MINMAX")
+                mm.Columns.Add("MMIN", GetType(Date)) : mm.Columns.Add("MMAX", GetType(Date))
+                If t.Rows.Count > 0 Then mm.Rows.Add(t.Rows.Cast(Of DataRow)().Min(Function(x) CDate(x("Din_Pocetak"))), t.Rows.Cast(Of DataRow)().Max(Function(x) CDate(x("Din_Kraj"))))
+                Return New Dictionary(Of String, Object) From {{"", ds}, {"sMessage", ""}}
         End Select
         Return Nothing
     End Function

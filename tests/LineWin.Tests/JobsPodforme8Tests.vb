@@ -118,4 +118,63 @@ Public Class JobsPodforme8Tests
         End Try
     End Sub
 
+    ''' <summary>Restarts the stand-in server on the seed folder given, after writing a family's table into it (rows only).</summary>
+    Private Sub Posluzi(ByVal folder As String, ByVal porodica As String, ByVal tabela As String, ByVal kolone As String(), ByVal redovi As Object()())
+        Dim ds As New DataSet(porodica)
+        Dim t = ds.Tables.Add(tabela)
+        For i = 0 To kolone.Length - 1
+            Dim j = i
+            t.Columns.Add(kolone(i), redovi.Select(Function(r) r(j)).First(Function(v) Not IsDBNull(v)).GetType())
+        Next
+        For Each r In redovi
+            t.Rows.Add(r)
+        Next
+        ds.WriteXml(IO.Path.Combine(folder, porodica & ".xml"), XmlWriteMode.IgnoreSchema)
+        server.Stop()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, folder, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+    End Sub
+
+    ' BUILD "ponude" -> BuildPonudeForm, its "dynamic plan" button -> BuildDinPlanForm. The offer's lines have no save in the
+    ' program (classBuildPonudeSta.Snimi is empty and the contract has no line save): they are the server's seed, two of the
+    ' first offer with start and end, one without; the second offer has none (its plan is empty, on today).
+    <Fact>
+    Public Sub DynamicPlanShowsTheOffersDatedLinesFromItsFirstStart()
+        Dim pocetak = New Date(Today.Year, 3, 1)
+        Posluzi(JobsServisTests.Podaci(), "PonudeSta", "tblPonudeSta", {"StavkaID", "PonudaID", "RBr", "Naziv", "Vrsta", "JM", "Kol", "Cijena", "Iznos", "Kooperant", "Din_Pocetak", "Din_Kraj"},
+                {New Object() {1, 1, "1", "Iskop", 2, "m3", 100, 5, 500, "", pocetak, pocetak.AddDays(9)},
+                 New Object() {2, 1, "2", "Temelji", 2, "m3", 40, 80, 3200, "", pocetak.AddDays(7), pocetak.AddDays(24)},
+                 New Object() {3, 1, "3", "Krov", 2, "m2", 120, 30, 3600, "", DBNull.Value, DBNull.Value}})
+        Using f = JobsServisTests.Glavna()
+            Dim p = JobsServisTests.Pokreni(Of BuildPonudeForm)(f, f.rpBuild, f.buildPonude)
+            For Each par In {({"1/26", "Stambena zgrada A", "K1"}), ({"2/26", "Poslovni objekt B", "K2"})}
+                Klik(p.btnNovoZaglavlje)
+                If p.txtBroj.Text = "" Then p.txtBroj.Text = par(0)
+                p.txtNaziv.Text = par(1)
+                Assert.True(JobsAlatiTests.Unesi(p.txtPartner, par(2)))
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(p.btnSnimiZag)))
+            Next
+            Dim plan = Function(ponuda As Integer) As BuildDinPlanForm
+                           p.GVZag.FocusedRowHandle = p.GVZag.LocateByValue(0, p.colPonuda, ponuda)
+                           GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(p.btnDinPlan, New Object() {Nothing})
+                           Return Application.OpenForms.OfType(Of BuildDinPlanForm)().Single(Function(x) Not x.IsDisposed)
+                       End Function
+            Dim d = plan(1)
+            Dim stavke = CType(d.DinStorage.Appointments.DataSource, DataTable).Rows.Cast(Of DataRow)()
+            Assert.Equal({"Iskop", "Temelji"}, stavke.Select(Function(r) CStr(r("AppCaption"))))
+            Assert.Equal(2, d.DinStorage.Resources.Count)
+            Assert.Equal({pocetak.AddDays(9), pocetak.AddDays(24)}, stavke.Select(Function(r) CDate(r("Din_Kraj"))))
+            ' Two days before the first start; under 90 days the day scale instead of the week's.
+            Assert.Equal(pocetak.AddDays(-2), d.SC.Start)
+            Assert.True(d.SC.Views.TimelineView.Scales(4).Enabled)
+            Assert.False(d.SC.Views.TimelineView.Scales(3).Enabled)
+            ' The second offer: nothing to plan, the plan opens on today.
+            d = plan(2)
+            Assert.Empty(CType(d.DinStorage.Appointments.DataSource, DataTable).Rows)
+            Assert.Equal(Today.AddDays(-2), d.SC.Start)
+            Klik(d.btnIzlaz)
+            p.Close()
+        End Using
+    End Sub
+
 End Class
