@@ -4,6 +4,7 @@
 ' (IzRoka; any when it is empty), get the new expiry (uRok); iCount gives how many. Its daily control
 ' (DnevnaKontrolaRokova, ROK_DnevnaKontrola): the lines of the kept documents of the day sent, with their expiry.
 ' The construction offer's dynamic plan (BuildDinPlanForm, CloudBuild DinPlan_PopulateSC): the offer's kept dated lines.
+' The touch till's "to the room" (POSSobeForm, CloudHotel POS_PopulateGid): the stays of the hotel property of the till's warehouse.
 Partial Public Class Store
 
     ''' <summary>The answer of one of the operations above, or Nothing for any other operation.</summary>
@@ -80,6 +81,24 @@ Partial Public Class Store
                 Dim mm = ds.Tables.Add("MINMAX")
                 mm.Columns.Add("MMIN", GetType(Date)) : mm.Columns.Add("MMAX", GetType(Date))
                 If t.Rows.Count > 0 Then mm.Rows.Add(t.Rows.Cast(Of DataRow)().Min(Function(x) CDate(x("Din_Pocetak"))), t.Rows.Cast(Of DataRow)().Max(Function(x) CDate(x("Din_Kraj"))))
+                Return New Dictionary(Of String, Object) From {{"", ds}, {"sMessage", ""}}
+            Case "POS_PopulateGid"
+                ' The till's "to the room" (POSSobeForm): the kept stays (family Posjete) of the hotel property (Objekti) whose
+                ' warehouse or minibar warehouse is the till's, as the hotel journal's link lists them (Podforme4.vb).
+                Dim t As New DataTable("Sobe")
+                For Each k In {"POSS_ID", "OdDatum", "DoDatum", "Osoba", "BrojSobe", "POSS_SOB_TIP", "POSS_SOB_KAT"}
+                    t.Columns.Add(k, If(k = "POSS_ID", GetType(Integer), If(k.EndsWith("Datum"), GetType(Date), GetType(String))))
+                Next
+                SyncLock _lock
+                    Dim objekti = Redovi(Kept(firma, "Objekti", False)).Where(Function(o) {s(o("OBJ_SKLADISTE")), s(o("OBJ_SKLADISTEMINI"))}.Contains(s(ulaz("MojeSkladID")))).Select(Function(o) s(o("OBJ_ID"))).ToList()
+                    Dim sobe = Redovi(Kept(firma, "Sobe", False))
+                    For Each p In Redovi(Kept(firma, "Posjete", False)).Where(Function(r) objekti.Contains(s(r("POSS_OBJEKATID"))))
+                        Dim d = Function(bor As String, rez As String) If(IsDBNull(p(bor)), p(rez), p(bor))
+                        t.Rows.Add(p("POSS_ID"), d("POSS_ODBOR", "POSS_ODREZ"), d("POSS_DOBOR", "POSS_DOREZ"), p("POSS_OSOBAIME"),
+                                   sobe.Where(Function(x) s(x("ID")) = s(p("POSS_SOB_ID"))).Select(Function(x) s(x("Broj"))).FirstOrDefault(), p("POSS_SOB_TIP"), p("POSS_SOB_KAT"))
+                    Next
+                End SyncLock
+                Dim ds As New DataSet(op.Name) : ds.Tables.Add(t)
                 Return New Dictionary(Of String, Object) From {{"", ds}, {"sMessage", ""}}
         End Select
         Return Nothing

@@ -3,8 +3,9 @@ Imports System.Windows.Forms
 Imports LineWin
 
 ' Sub-dialogs reached only from other screens (issue "Every job works"), eighth part: the FEFO book's global change of
-' expiry dates and daily control (KnjigaRokovaForm), ... The host is opened from its ribbon item, the dialog from the
-' host's own control; seeds and screen helpers are the siblings' (JobsAlatiTests ...), called, not copied.
+' expiry dates and daily control (KnjigaRokovaForm), the construction offer's dynamic plan (BuildPonudeForm) and the touch
+' till's "to the room" (TouchPlacanjeForm). The host is opened from its ribbon item, the dialog from the host's own control;
+' seeds and screen helpers are the siblings' (JobsAlatiTests, JobsServisTests, JobsKasaTests), called, not copied.
 Public Class JobsPodforme8Tests
     Implements IDisposable
 
@@ -118,8 +119,8 @@ Public Class JobsPodforme8Tests
         End Try
     End Sub
 
-    ''' <summary>Restarts the stand-in server on the seed folder given, after writing a family's table into it (rows only).</summary>
-    Private Sub Posluzi(ByVal folder As String, ByVal porodica As String, ByVal tabela As String, ByVal kolone As String(), ByVal redovi As Object()())
+    ''' <summary>Writes a family's table into the seed folder (rows only; each column of its first value's type).</summary>
+    Private Shared Sub Pisi(ByVal folder As String, ByVal porodica As String, ByVal tabela As String, ByVal kolone As String(), ByVal redovi As Object()())
         Dim ds As New DataSet(porodica)
         Dim t = ds.Tables.Add(tabela)
         For i = 0 To kolone.Length - 1
@@ -130,6 +131,10 @@ Public Class JobsPodforme8Tests
             t.Rows.Add(r)
         Next
         ds.WriteXml(IO.Path.Combine(folder, porodica & ".xml"), XmlWriteMode.IgnoreSchema)
+    End Sub
+
+    ''' <summary>Restarts the stand-in server on the seed folder given.</summary>
+    Private Sub Posluzi(ByVal folder As String)
         server.Stop()
         server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, folder, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
         server.Start()
@@ -141,10 +146,12 @@ Public Class JobsPodforme8Tests
     <Fact>
     Public Sub DynamicPlanShowsTheOffersDatedLinesFromItsFirstStart()
         Dim pocetak = New Date(Today.Year, 3, 1)
-        Posluzi(JobsServisTests.Podaci(), "PonudeSta", "tblPonudeSta", {"StavkaID", "PonudaID", "RBr", "Naziv", "Vrsta", "JM", "Kol", "Cijena", "Iznos", "Kooperant", "Din_Pocetak", "Din_Kraj"},
+        Dim folder = JobsServisTests.Podaci()
+        Pisi(folder, "PonudeSta", "tblPonudeSta", {"StavkaID", "PonudaID", "RBr", "Naziv", "Vrsta", "JM", "Kol", "Cijena", "Iznos", "Kooperant", "Din_Pocetak", "Din_Kraj"},
                 {New Object() {1, 1, "1", "Iskop", 2, "m3", 100, 5, 500, "", pocetak, pocetak.AddDays(9)},
                  New Object() {2, 1, "2", "Temelji", 2, "m3", 40, 80, 3200, "", pocetak.AddDays(7), pocetak.AddDays(24)},
                  New Object() {3, 1, "3", "Krov", 2, "m2", 120, 30, 3600, "", DBNull.Value, DBNull.Value}})
+        Posluzi(folder)
         Using f = JobsServisTests.Glavna()
             Dim p = JobsServisTests.Pokreni(Of BuildPonudeForm)(f, f.rpBuild, f.buildPonude)
             For Each par In {({"1/26", "Stambena zgrada A", "K1"}), ({"2/26", "Poslovni objekt B", "K2"})}
@@ -175,6 +182,133 @@ Public Class JobsPodforme8Tests
             Klik(d.btnIzlaz)
             p.Close()
         End Using
+    End Sub
+
+    Private Shared Function Kasa(ByVal ime As String, ParamArray ByVal args As Object()) As Object
+        Return GetType(JobsKasaTests).GetMethod(ime, BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, args)
+    End Function
+
+    ''' <summary>Runs the call; each modal window of a type radnje names is worked once by its action (after the tick that
+    ''' found it, so that a window it opens is seen by a later tick), every other modal window (a message) is closed;
+    ''' gives the messages' count. An action's failure is thrown after the call.</summary>
+    Private Shared Function Radi(ByVal poziv As Action, ByVal radnje As Dictionary(Of Type, Action(Of Form))) As Integer
+        Dim poruke = 0
+        Dim uradjeni As New HashSet(Of Form)
+        Dim greska As Exception = Nothing
+        Using tm As New Timer With {.Interval = 100}
+            AddHandler tm.Tick, Sub()
+                                    Dim m = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal AndAlso x.Visible)
+                                    If m Is Nothing Then Return
+                                    If Not radnje.ContainsKey(m.GetType()) Then
+                                        m.Close() : poruke += 1
+                                    ElseIf uradjeni.Add(m) Then
+                                        m.BeginInvoke(Sub()
+                                                          Try
+                                                              radnje(m.GetType())(m)
+                                                          Catch ex As Exception
+                                                              greska = If(greska, New Exception(m.GetType().Name, ex))
+                                                              m.Close()
+                                                          End Try
+                                                      End Sub)
+                                    End If
+                                End Sub
+            tm.Start()
+            poziv()
+            tm.Stop()
+        End Using
+        If greska IsNot Nothing Then Throw New Exception("In a dialog", greska)
+        Return poruke
+    End Function
+
+    ' MP "POS kasa" of a restaurant -> TouchPOSForm (the till, seed and fiscal settings of JobsKasaTests), a waiter's bill of
+    ' two coffees and a juice; its payment (TouchPlacanjeForm) with the hotel licence has "to the room" -> POSSobeForm: the
+    ' stays of the hotel property of the till's warehouse (seeded; another property's stay is not listed). Nothing picked
+    ' keeps the dialog; the picked stay and its room come back, and the bill is saved charged to that stay with the room's
+    ' slip on the fiscal printer instead of a fiscal receipt.
+    <Fact>
+    Public Sub TouchTillChargesABillToTheChosenHotelRoom()
+        Dim folder = CStr(Kasa("Podaci"))
+        Dim danas = Today
+        Pisi(folder, "Objekti", "tblObjekti", {"OBJ_ID", "OBJ_NAZIV", "OBJ_AKTIVNO", "OBJ_SKLADISTE", "OBJ_SKLADISTEMINI"},
+             {New Object() {"1", "Hotel Jadran", 1S, 2S, 0S}, New Object() {"2", "Vila Mare", 1S, 5S, 0S}})
+        Pisi(folder, "Sobe", "tblSobe", {"ID", "Broj"}, {New Object() {1, "101"}, New Object() {2, "102"}, New Object() {3, "201"}})
+        Pisi(folder, "Posjete", "tblPosjete", {"POSS_ID", "POSS_OBJEKATID", "POSS_SOB_ID", "POSS_OSOBAIME", "POSS_ODREZ", "POSS_DOREZ", "POSS_ODBOR", "POSS_DOBOR", "POSS_SOB_TIP", "POSS_SOB_KAT"},
+             {New Object() {11, "1", 1, "Ana Anic", danas, danas.AddDays(2), danas, danas.AddDays(2), "DBL", "LUX"},
+              New Object() {12, "1", 2, "Marko Maric", danas, danas.AddDays(3), danas, danas.AddDays(3), "DBL", "LUX"},
+              New Object() {13, "2", 3, "Ivo Ivic", danas, danas.AddDays(1), danas, danas.AddDays(1), "DBL", "LUX"}})
+        Posluzi(folder)
+        Dim staraVrsta = POSKasaVrsta, staroPRO = GL_PRO, staroHotel = GL_HOTEL
+        Dim nsc = IO.Path.Combine(IO.Path.GetTempPath(), "JobsPodforme8NSC_" & Guid.NewGuid().ToString("N")) & IO.Path.DirectorySeparatorChar
+        IO.Directory.CreateDirectory(nsc)
+        Dim postavke = String.Format("{0}{1}\", gMyDocFolder, gFirmaGUID) & "FiskalnePostavke.xml"
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(postavke.Replace("\", IO.Path.DirectorySeparatorChar)))
+        GL_PRO = 1
+        Try
+            Dim fisk As New DataTable("Fiskalni")
+            For Each k In {"driver", "model", "iosa", "outfolder", "infolder"}
+                fisk.Columns.Add(k, If(k = "driver", GetType(Short), GetType(String)))
+            Next
+            fisk.Rows.Add(CShort(FiskalniPrinter.NSC), "F", "", nsc, nsc)
+            fisk.WriteXml(postavke, XmlWriteMode.WriteSchema)
+            ZatvoriPoruke(Sub()
+                              Kasa("Ucitaj")
+                              InicijalizacijaFiskalnihUredjaja()
+                          End Sub)
+            POSKasaVrsta = POSKasaLicenca.RESTORAN
+            GL_HOTEL = 1
+            Using f As New MainForm
+                Dim pos = Otvori(Of TouchPOSForm)(f, f.rpMP, f.btnMPPOS)
+                ZatvoriPoruke(Sub() Kasa("Ucitana", pos))
+                Radi(Sub() Klik(pos.btnLogon), New Dictionary(Of Type, Action(Of Form)) From {{GetType(POSFormAdminLogin), Sub(d)
+                                                                                                                                  Dim l = CType(d, POSFormAdminLogin)
+                                                                                                                                  l.txtKorisnik.Text = "admin" : l.txtLozinka.Text = "admin123"
+                                                                                                                                  Klik(l.btnPrijava)
+                                                                                                                              End Sub}})
+                Klik(pos.pnlKonobariLogovani.Controls.OfType(Of DevExpress.XtraEditors.SimpleButton)().First(Function(b) b IsNot pos.btnK1))
+                For Each sifra In {"A1", "A1", "A2"}
+                    pos.CView.FocusedRowHandle = Enumerable.Range(0, pos.CView.RowCount).First(Function(i) CStr(pos.CView.GetRowCellValue(i, pos.colART_SIFRA)) = sifra)
+                    ZatvoriPoruke(Sub() GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(pos.GCArtikli, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0)}))
+                Next
+                Dim sobe As New List(Of String), ostao = False, soba = {"", ""}
+                Dim poruke = Radi(Sub() Klik(pos.btnPrintFiskalni), New Dictionary(Of Type, Action(Of Form)) From {
+                     {GetType(TouchPlacanjeForm), Sub(d)
+                                                      Dim pl = CType(d, TouchPlacanjeForm)
+                                                      Klik(pl.btnNaSobu)
+                                                      soba = {pl.lblPossID.Text, pl.lblBrojSobe.Text}
+                                                      Klik(pl.btnPrintRacun)
+                                                  End Sub},
+                     {GetType(POSSobeForm), Sub(d)
+                                                Dim ps = CType(d, POSSobeForm)
+                                                sobe.AddRange(Enumerable.Range(0, ps.GView.RowCount).Select(Function(i) CStr(ps.GView.GetRowCellValue(i, ps.col_Osoba)) & "/" & CStr(ps.GView.GetRowCellValue(i, ps.col_BrojSobe))))
+                                                ' Nothing picked (the filter row): the dialog stays.
+                                                ps.GView.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle
+                                                Klik(ps.btnPrenesi)
+                                                ostao = Not ps.IsDisposed
+                                                ps.GView.FocusedRowHandle = ps.GView.LocateByValue(0, ps.col_Osoba, "Marko Maric")
+                                                Klik(ps.btnPrenesi)
+                                            End Sub}})
+                Assert.Equal(0, poruke)
+                Assert.Equal({"Ana Anic/101", "Marko Maric/102"}, sobe.OrderBy(Function(x) x))
+                Assert.True(ostao)
+                Assert.Equal({"12", "102"}, soba)
+                ' The store's retail invoices of the month: the bill, charged to the stay (its id where the till keeps it, RMZ_FAKPOPUST).
+                Dim fakture = classRMZag.PopulateGridZagFakt("2", 22S, 2S, CShort(Today.Year), CShort(Today.Month)).Rows.Cast(Of DataRow)().ToList()
+                Assert.Single(fakture)
+                Assert.Equal(12D, CDec(fakture(0)("RMZ_FAKPOPUST")))
+                Dim zagID = CInt(fakture(0)("RMZ_ID"))
+                Assert.Equal(7D, classRMSta.PopulateGridStaFakt(zagID).Rows.Cast(Of DataRow)().Sum(Function(r) CDec(r("RMS_IZLAZMPV"))))
+                Dim ispis = String.Concat(IO.Directory.GetFiles(nsc).Select(Function(x) IO.File.ReadAllText(x)))
+                Assert.Contains("Soba: 102", ispis)
+                pos.Close()
+            End Using
+        Finally
+            POSKasaVrsta = staraVrsta : GL_PRO = staroPRO : GL_HOTEL = staroHotel
+            If IO.File.Exists(postavke) Then IO.File.Delete(postavke)
+            InicijalizacijaFiskalnihUredjaja()
+            Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\lorneTra\LineWin", True)?.DeleteValue("ELPOSProdavnica", False)
+            Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\lorneTra\LineWin", True)?.DeleteValue("ELPOSKasa", False)
+            IO.Directory.Delete(nsc, True)
+        End Try
     End Sub
 
 End Class
