@@ -5,6 +5,7 @@
 ' (DnevnaKontrolaRokova, ROK_DnevnaKontrola): the lines of the kept documents of the day sent, with their expiry.
 ' The construction offer's dynamic plan (BuildDinPlanForm, CloudBuild DinPlan_PopulateSC): the offer's kept dated lines.
 ' The touch till's "to the room" (POSSobeForm, CloudHotel POS_PopulateGid): the stays of the hotel property of the till's warehouse.
+' The CRM's tasks (CrmZadaci below).
 Partial Public Class Store
 
     ''' <summary>The answer of one of the operations above, or Nothing for any other operation.</summary>
@@ -100,8 +101,115 @@ Partial Public Class Store
                 End SyncLock
                 Dim ds As New DataSet(op.Name) : ds.Tables.Add(t)
                 Return New Dictionary(Of String, Object) From {{"", ds}, {"sMessage", ""}}
+            Case "CRM_PopulateGridPartneri", "CRM_GetVrstaDS", "CRM_SnimiTask", "CRM_PopulateGridTasks", "CRM_TaskGetRow", "CRM_LoadFields", "CRM_LoadFields2", "CRM_SnimiTask2"
+                Return CrmZadaci(op, firma, ulaz)
         End Select
         Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' The CRM's tasks (CRMForm, CRMSingle, CRMSingle2; CloudAlati CRM_...), kept apart (family CRMTask): a save (CRM_SnimiTask)
+    ''' keeps the task's row (DT1) under the next id when new, with its type (Tip), and its contacts' or colleagues' rows (DT2,
+    ''' DT3) as its links; a reply (CRM_SnimiTask2) sets the task's status and answer and is kept with its time. The partners'
+    ''' list is the kept partners; a type's kinds (CRM_GetVrstaDS) the kept kinds (family CRMVrste: VR_ID, VR_TIPID, VR_NAZIV).
+    ''' A task's row for the grids: the kind's and the partner's names; the type's and the status's names are the language
+    ''' table's texts the program keys them by (CRM_TipNaziv 2992 + type, GetStatusNaziv 3000/538/1765): the stand-in has
+    ''' no tables, so the keys, as the program's LR shows a missing text. A reply names no user: its name stays empty.
+    ''' </summary>
+    Private Function CrmZadaci(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        Dim s = Function(v As Object) Convert.ToString(v)
+        SyncLock _lock
+            Dim ds = Kept(firma, "CRMTask", True)
+            If Not ds.Tables.Contains("Odgovori") Then
+                Dim o = ds.Tables.Add("Odgovori")
+                o.Columns.Add("CRM_ID", GetType(Integer)) : o.Columns.Add("CRM_DATUM_VRIJEME", GetType(Date)) : o.Columns.Add("Ime") : o.Columns.Add("Prezime") : o.Columns.Add("CRM_ODGOVOR")
+            End If
+            Dim vrste = Redovi(Kept(firma, "CRMVrste", False))
+            Dim odgovor As New DataSet(op.Name)
+            Select Case op.Name
+                Case "CRM_PopulateGridPartneri"
+                    Dim p = Kept(firma, "Partneri", False)
+                    odgovor.Tables.Add(If(p Is Nothing OrElse p.Tables.Count = 0, New DataTable("Partneri"), p.Tables(0).Copy()))
+                    Return New Dictionary(Of String, Object) From {{"", odgovor}}
+                Case "CRM_GetVrstaDS"
+                    Dim t = odgovor.Tables.Add("Vrste")
+                    t.Columns.Add("VR_ID", GetType(Integer)) : t.Columns.Add("VR_NAZIV")
+                    For Each v In vrste.Where(Function(x) s(x("VR_TIPID")) = s(ulaz("Tip")))
+                        t.Rows.Add(v("VR_ID"), v("VR_NAZIV"))
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", odgovor}}
+                Case "CRM_SnimiTask"
+                    Dim poslano = CType(ulaz("DS"), DataSet)
+                    If Not ds.Tables.Contains("Taskovi") Then
+                        Dim tk = poslano.Tables(0).Clone() : tk.TableName = "Taskovi"
+                        tk.Columns.Add("TIP_ID", GetType(Integer)) : tk.Columns.Add("CRM_ODGOVOR")
+                        Dim vz = poslano.Tables(0).Clone() : vz.TableName = "Veze"
+                        ds.Tables.Add(tk) : ds.Tables.Add(vz)
+                    End If
+                    Dim taskovi = ds.Tables("Taskovi"), veze = ds.Tables("Veze")
+                    Dim id = CInt(poslano.Tables(0).Rows(0)("CRM_ID"))
+                    If CBool(ulaz("isNew")) Then id = taskovi.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("CRM_ID"))).DefaultIfEmpty(0).Max() + 1
+                    Dim staro = taskovi.Select("CRM_ID = " & id).FirstOrDefault()
+                    Dim red = taskovi.NewRow()
+                    For Each c As DataColumn In poslano.Tables(0).Columns
+                        red(c.ColumnName) = poslano.Tables(0).Rows(0)(c)
+                    Next
+                    red("CRM_ID") = id : red("TIP_ID") = ulaz("Tip") : red("CRM_ODGOVOR") = If(staro Is Nothing, DBNull.Value, staro("CRM_ODGOVOR"))
+                    If staro IsNot Nothing Then taskovi.Rows.Remove(staro)
+                    taskovi.Rows.Add(red)
+                    For Each v In veze.Select("CRM_OTACID = " & id)
+                        veze.Rows.Remove(v)
+                    Next
+                    For Each t In poslano.Tables.Cast(Of DataTable)().Skip(1)
+                        For Each r As DataRow In t.Rows
+                            Dim v = veze.Rows.Add(r.ItemArray)
+                            v("CRM_ID") = id : v("CRM_OTACID") = id
+                        Next
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", id}, {"sMessage", ""}}
+                Case "CRM_SnimiTask2"
+                    Dim red = If(ds.Tables.Contains("Taskovi"), ds.Tables("Taskovi").Select("CRM_ID = " & CInt(ulaz("CRM_ID"))).FirstOrDefault(), Nothing)
+                    If red Is Nothing Then Return New Dictionary(Of String, Object) From {{"", "CRM_ID " & s(ulaz("CRM_ID"))}}
+                    red("CRM_STATUS") = ulaz("CRM_STATUS") : red("CRM_ODGOVOR") = ulaz("CRM_ODGOVOR")
+                    ds.Tables("Odgovori").Rows.Add(red("CRM_ID"), Date.Now, "", "", ulaz("CRM_ODGOVOR"))
+                    Return New Dictionary(Of String, Object) From {{"", ""}}
+            End Select
+            Dim zadaci = If(ds.Tables.Contains("Taskovi"), ds.Tables("Taskovi").Rows.Cast(Of DataRow)().ToList(), New List(Of DataRow))
+            If op.Name = "CRM_LoadFields" OrElse op.Name = "CRM_LoadFields2" Then
+                Dim red = zadaci.FirstOrDefault(Function(r) s(r("CRM_ID")) = s(ulaz("ID")))
+                Dim t0 = If(red Is Nothing, New DataTable("Task"), red.Table.Clone())
+                If red IsNot Nothing Then t0.ImportRow(red)
+                odgovor.Tables.Add(t0)
+                If op.Name = "CRM_LoadFields" Then
+                    Dim t1 = ds.Tables("Veze").Clone()
+                    For Each v In ds.Tables("Veze").Select("CRM_OTACID = " & CInt(ulaz("ID")))
+                        t1.ImportRow(v)
+                    Next
+                    odgovor.Tables.Add(t1)
+                Else
+                    Dim t1 = ds.Tables("Odgovori").Clone()
+                    For Each o In ds.Tables("Odgovori").Select("CRM_ID = " & CInt(ulaz("ID")), "CRM_DATUM_VRIJEME")
+                        t1.ImportRow(o)
+                    Next
+                    odgovor.Tables.Add(t1)
+                End If
+                ' CRMSingle shows Odgovor as the task's answer; CRMSingle2 warns of it (its answer is the task row's CRM_ODGOVOR).
+                Return New Dictionary(Of String, Object) From {{"", odgovor}, {"Odgovor", If(red Is Nothing OrElse op.Name = "CRM_LoadFields2", "", s(red("CRM_ODGOVOR")))}}
+            End If
+            ' The tasks' grid (of a partner; all when none is sent) and one task's row.
+            Dim g = odgovor.Tables.Add("Taskovi")
+            For Each k In {"CRM_ID", "DOCFLAG", "TIP_ID", "TIPNAZIV", "VR_NAZIV", "CRM_PARTNER", "CRM_SIFRA", "CRM_SERBR", "CRM_DATUM", "CRM_NAPOMENA", "CRM_USERID", "USERNAME", "CRM_STATUS", "STATUSNAZIV", "CRM_OTACID", "CRM_DDC", "P_NAZIV", "KORISNIK2"}
+                g.Columns.Add(k, If({"CRM_ID", "DOCFLAG", "TIP_ID", "CRM_OTACID", "CRM_STATUS"}.Contains(k), GetType(Integer), If(k = "CRM_DATUM", GetType(Date), If(k = "CRM_USERID", GetType(Guid), GetType(String)))))
+            Next
+            Dim partner = s(If(op.Name = "CRM_TaskGetRow", Nothing, ulaz("Partner_PraznoSveMoje")))
+            For Each r In zadaci.Where(Function(x) If(op.Name = "CRM_TaskGetRow", s(x("CRM_ID")) = s(ulaz("ID")), partner = "" OrElse s(x("CRM_PARTNER")) = partner))
+                Dim status = s(r("CRM_STATUS"))
+                g.Rows.Add(r("CRM_ID"), 0, r("TIP_ID"), CStr(2992 + CInt(r("TIP_ID"))), vrste.Where(Function(v) s(v("VR_ID")) = s(r("CRM_VR_ID"))).Select(Function(v) s(v("VR_NAZIV"))).FirstOrDefault(),
+                           r("CRM_PARTNER"), r("CRM_SIFRA"), r("CRM_SERBR"), r("CRM_DATUM"), r("CRM_NAPOMENA"), r("CRM_USERID"), "", r("CRM_STATUS"),
+                           If(status = "1", "538", If(status = "2", "1765", "3000")), r("CRM_OTACID"), r("CRM_DDC"), NazivPartnera(firma, r("CRM_PARTNER")), "")
+            Next
+            Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
+        End SyncLock
     End Function
 
 End Class

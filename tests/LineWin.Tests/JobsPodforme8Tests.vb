@@ -311,4 +311,63 @@ Public Class JobsPodforme8Tests
         End Try
     End Sub
 
+    ' AL "CRM" -> CRMForm: the partners' list; a partner's new task (its context menu "tasks") -> CRMSingle: without a note
+    ' the warning and the window stays; two tasks of two kinds saved, listed under the partner with their kinds; a task's
+    ' change (context menu) -> CRMSingle2 (a task's type is 2): an answer and the status "done" saved; opened again, the
+    ' earlier answer is listed. The kinds are the seed's (the program reads them); the type's and status's names are the
+    ' language table's keys (no tables here).
+    <Fact>
+    Public Sub CrmTasksOfAPartnerAreSavedAndAnswered()
+        Dim folder = JobsAlatiTests.Podaci()
+        Pisi(folder, "Partneri", "tblPartneri", {"P_SIFRA", "P_NAZIV", "P_TIP", "P_Aktivno", "P_CENTRALAKUPCA"},
+             {New Object() {"K1", "Kupac d.o.o.", "254", 1, ""}, New Object() {"K2", "Drugi d.o.o.", "254", 1, ""}, New Object() {"C1", "Ivan Kontakt", "1", 1, "K1"}})
+        Pisi(folder, "CRMVrste", "tblCRMVrste", {"VR_ID", "VR_TIPID", "VR_NAZIV"}, {New Object() {10, 2, "Poziv"}, New Object() {11, 2, "Ponuda"}, New Object() {20, 5, "Servis"}})
+        Posluzi(folder)
+        classPartneri.QueuePartneri(1)
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim c = JobsAlatiTests.Ucitaj(JobsServisTests.Pokreni(Of CRMForm)(f, f.rpALATI, f.ALCRM))
+            Assert.Equal(3, c.GVPartneri.RowCount)
+            c.GVPartneri.FocusedRowHandle = c.GVPartneri.LocateByValue(0, c.colP_SIFRA, "K1")
+            Assert.Equal(0, c.GVTasks.RowCount)
+            For Each par In {({"Poslati ponudu", "11"}), ({"Nazvati kupca", "10"})}
+                c.cm_Tasks_Zadaci.PerformClick()
+                Dim z = JobsAlatiTests.Ucitaj(f.MdiChildren.OfType(Of CRMSingle)().Single(Function(x) Not x.IsDisposed))
+                Assert.Equal("K1", z.txtPartner.Text)
+                Assert.Equal({"Ponuda", "Poziv"}, CType(z.cboVrsta.Properties.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("VR_NAZIV"))).OrderBy(Function(x) x))
+                z.cboVrsta.EditValue = CInt(par(1))
+                If par(0) = "Poslati ponudu" Then
+                    ' Without a note: the warning, the window stays.
+                    Assert.Equal(1, ZatvoriPoruke(Sub() Klik(z.btnSnimi)))
+                    Assert.False(z.IsDisposed)
+                End If
+                z.txtNapomena.Text = par(0)
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(z.btnSnimi)))
+                Assert.True(z.IsDisposed)
+            Next
+            Dim zadaci = Function() Enumerable.Range(0, c.GVTasks.RowCount).Select(Function(i) c.GVTasks.GetDataRow(i)).ToList()
+            Assert.Equal({"Nazvati kupca/Poziv/Kupac d.o.o.", "Poslati ponudu/Ponuda/Kupac d.o.o."}, zadaci().Select(Function(r) r("CRM_NAPOMENA") & "/" & r("VR_NAZIV") & "/" & r("P_NAZIV")).OrderBy(Function(x) x))
+            ' Another partner has none; back on K1 the tasks come from the server again.
+            c.GVPartneri.FocusedRowHandle = c.GVPartneri.LocateByValue(0, c.colP_SIFRA, "K2")
+            Assert.Equal(0, c.GVTasks.RowCount)
+            c.GVPartneri.FocusedRowHandle = c.GVPartneri.LocateByValue(0, c.colP_SIFRA, "K1")
+            Assert.Equal(2, c.GVTasks.RowCount)
+            For Each odgovor In {"Ponuda poslana", "Kupac potvrdio"}
+                c.GVTasks.FocusedRowHandle = c.GVTasks.LocateByValue(0, c.cotCRM_NAPOMENA, "Poslati ponudu")
+                c.cm_Tasks_Izmjeni.PerformClick()
+                Dim o = f.MdiChildren.OfType(Of CRMSingle2)().Single(Function(x) Not x.IsDisposed)
+                Assert.Empty(JobsAlatiTests.TekstoviPoruka(Sub() JobsAlatiTests.Ucitaj(o)))
+                Assert.Equal("Poslati ponudu", o.txtNapomena.Text)
+                Assert.Equal(odgovor = "Kupac potvrdio", o.txtOstali.Text.Contains(": Ponuda poslana"))
+                o.txtOdgovor.Text = odgovor
+                o.cboStatus.EditValue = If(odgovor = "Ponuda poslana", "1", "2")
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(o.btnSnimi)))
+                Assert.True(o.IsDisposed)
+            Next
+            Assert.Equal("1765", CStr(zadaci().Single(Function(r) CStr(r("CRM_NAPOMENA")) = "Poslati ponudu")("STATUSNAZIV")))
+            Assert.Equal("3000", CStr(zadaci().Single(Function(r) CStr(r("CRM_NAPOMENA")) = "Nazvati kupca")("STATUSNAZIV")))
+            c.Close()
+        End Using
+    End Sub
+
 End Class
