@@ -5,7 +5,7 @@
 ' (DnevnaKontrolaRokova, ROK_DnevnaKontrola): the lines of the kept documents of the day sent, with their expiry.
 ' The construction offer's dynamic plan (BuildDinPlanForm, CloudBuild DinPlan_PopulateSC): the offer's kept dated lines.
 ' The touch till's "to the room" (POSSobeForm, CloudHotel POS_PopulateGid): the stays of the hotel property of the till's warehouse.
-' The CRM's tasks (CrmZadaci below).
+' The CRM's tasks (CrmZadaci below); the fiscal register's row after a ticket's save (Fiskalizacija_PopulateCurrentRow).
 Partial Public Class Store
 
     ''' <summary>The answer of one of the operations above, or Nothing for any other operation.</summary>
@@ -100,6 +100,24 @@ Partial Public Class Store
                     Next
                 End SyncLock
                 Dim ds As New DataSet(op.Name) : ds.Tables.Add(t)
+                Return New Dictionary(Of String, Object) From {{"", ds}, {"sMessage", ""}}
+            Case "Fiskalizacija_PopulateCurrentRow"
+                ' The fiscal register's row after a ticket's save (CRMSingle's call back): the kept device of the ID sent (Ostalo2.vb),
+                ' its ticket columns (TEH_*) empty as the register's grid gives them (their source is not told).
+                Dim ds As New DataSet(op.Name)
+                SyncLock _lock
+                    Dim r = Kept(firma, "FiskalniRegistar", False)
+                    Dim t = If(r Is Nothing OrElse r.Tables.Count = 0, New DataTable("FiskalniRegistar"), r.Tables(0).Clone())
+                    If r IsNot Nothing AndAlso r.Tables.Count > 0 Then
+                        For Each x In r.Tables(0).Rows.Cast(Of DataRow)().Where(Function(y) s(y("ID")) = s(ulaz("ID")))
+                            t.ImportRow(x)
+                        Next
+                    End If
+                    For Each k In {"TEH_DP", "TEH_DANI", "TEH_STATUS", "TEH_DATUM", "TEH_BOJA", "TEH_ID"}.Where(Function(x) Not t.Columns.Contains(x))
+                        t.Columns.Add(k)
+                    Next
+                    ds.Tables.Add(t)
+                End SyncLock
                 Return New Dictionary(Of String, Object) From {{"", ds}, {"sMessage", ""}}
             Case "CRM_PopulateGridPartneri", "CRM_GetVrstaDS", "CRM_SnimiTask", "CRM_PopulateGridTasks", "CRM_TaskGetRow", "CRM_LoadFields", "CRM_LoadFields2", "CRM_SnimiTask2"
                 Return CrmZadaci(op, firma, ulaz)

@@ -311,6 +311,17 @@ Public Class JobsPodforme8Tests
         End Try
     End Sub
 
+    ''' <summary>The CRM's seed: the tools page's (JobsAlatiTests), partners K1 (with its contact C1) and K2, the kinds of tasks and of products (the technical ones the fiscal register's
+    ''' ticket takes, 1030 and 1049).</summary>
+    Private Sub CrmPodaci()
+        Dim folder = JobsAlatiTests.Podaci()
+        Pisi(folder, "Partneri", "tblPartneri", {"P_SIFRA", "P_NAZIV", "P_TIP", "P_Aktivno", "P_CENTRALAKUPCA"},
+             {New Object() {"K1", "Kupac d.o.o.", "254", 1, ""}, New Object() {"K2", "Drugi d.o.o.", "254", 1, ""}, New Object() {"C1", "Ivan Kontakt", "1", 1, "K1"}})
+        Pisi(folder, "CRMVrste", "tblCRMVrste", {"VR_ID", "VR_TIPID", "VR_NAZIV"}, {New Object() {10, 2, "Poziv"}, New Object() {11, 2, "Ponuda"}, New Object() {1030, 5, "Tehnički pregled"}, New Object() {1049, 5, "Predračun Tehnički"}})
+        Posluzi(folder)
+        classPartneri.QueuePartneri(1)
+    End Sub
+
     ' AL "CRM" -> CRMForm: the partners' list; a partner's new task (its context menu "tasks") -> CRMSingle: without a note
     ' the warning and the window stays; two tasks of two kinds saved, listed under the partner with their kinds; a task's
     ' change (context menu) -> CRMSingle2 (a task's type is 2): an answer and the status "done" saved; opened again, the
@@ -318,12 +329,7 @@ Public Class JobsPodforme8Tests
     ' language table's keys (no tables here).
     <Fact>
     Public Sub CrmTasksOfAPartnerAreSavedAndAnswered()
-        Dim folder = JobsAlatiTests.Podaci()
-        Pisi(folder, "Partneri", "tblPartneri", {"P_SIFRA", "P_NAZIV", "P_TIP", "P_Aktivno", "P_CENTRALAKUPCA"},
-             {New Object() {"K1", "Kupac d.o.o.", "254", 1, ""}, New Object() {"K2", "Drugi d.o.o.", "254", 1, ""}, New Object() {"C1", "Ivan Kontakt", "1", 1, "K1"}})
-        Pisi(folder, "CRMVrste", "tblCRMVrste", {"VR_ID", "VR_TIPID", "VR_NAZIV"}, {New Object() {10, 2, "Poziv"}, New Object() {11, 2, "Ponuda"}, New Object() {20, 5, "Servis"}})
-        Posluzi(folder)
-        classPartneri.QueuePartneri(1)
+        CrmPodaci()
         Using f As New MainForm
             Dim h = f.Handle
             Dim c = JobsAlatiTests.Ucitaj(JobsServisTests.Pokreni(Of CRMForm)(f, f.rpALATI, f.ALCRM))
@@ -366,6 +372,45 @@ Public Class JobsPodforme8Tests
             Next
             Assert.Equal("1765", CStr(zadaci().Single(Function(r) CStr(r("CRM_NAPOMENA")) = "Poslati ponudu")("STATUSNAZIV")))
             Assert.Equal("3000", CStr(zadaci().Single(Function(r) CStr(r("CRM_NAPOMENA")) = "Nazvati kupca")("STATUSNAZIV")))
+            c.Close()
+        End Using
+    End Sub
+
+    ' ALATI "Fiskalizacija" -> FiskalizacijaForm, a device's context menu "new technical ticket" -> CRMSingle (type
+    ' products): the device's partner and IBFU are prefilled; without a note the warning, then saved with one; the CRM's
+    ' tasks of the partner (CRMForm) list the ticket with the device's IBFU. The device row's ticket columns (TEH_*) stay
+    ' empty: their source is not told (Ostalo2.vb).
+    <Fact>
+    Public Sub FiscalDevicesTechnicalTicketIsACrmTaskOfItsPartner()
+        CrmPodaci()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim x = Otvori(Of FiskalizacijaForm)(f, f.rpALATI, f.ALLFisalizacija)
+            For Each u In {({"AB123456", "U-1"}), ({"AB654321", "U-2"})}
+                Klik(x.btnNovi)
+                x.txtPartner.Text = "K1"
+                JobsBezMenija2Tests.NapustiPolje(x.txtPartner)
+                x.txtUgovor.Text = u(1)
+                x.deDatumFiskalizacije.EditValue = Today
+                x.cboStatus.EditValue = "FISKALIZOVAN"
+                x.txtIBFU.Text = u(0)
+                Klik(x.btnPrintaj)
+            Next
+            x.GView.FocusedRowHandle = x.GView.LocateByValue(0, x.colIBFU, "AB654321")
+            x.cm_NoviTehnicki.PerformClick()
+            Dim z = Application.OpenForms.OfType(Of CRMSingle)().Single()
+            Assert.Equal({"K1", "AB654321"}, {z.txtPartner.Text, z.txtSerBr.Text})
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(z.btnSnimi)))
+            Assert.False(z.IsDisposed)
+            z.txtNapomena.Text = "Redovni servis"
+            ZatvoriPoruke(Sub() Klik(z.btnSnimi))
+            Assert.True(z.IsDisposed)
+            Klik(x.btnIzlaz)
+            Dim c = JobsAlatiTests.Ucitaj(JobsServisTests.Pokreni(Of CRMForm)(f, f.rpALATI, f.ALCRM))
+            c.GVPartneri.FocusedRowHandle = c.GVPartneri.LocateByValue(0, c.colP_SIFRA, "K1")
+            Dim r = c.GVTasks.GetDataRow(0)
+            Assert.Equal(1, c.GVTasks.RowCount)
+            Assert.Equal({"Redovni servis", "AB654321", CStr(2992 + CRMSingle.enTip.Proizvodi), "Tehnički pregled"}, {CStr(r("CRM_NAPOMENA")), CStr(r("CRM_SERBR")), CStr(r("TIPNAZIV")), CStr(r("VR_NAZIV"))})
             c.Close()
         End Using
     End Sub
