@@ -417,6 +417,23 @@ Partial Public Class ArtikliForm
             frm.ShowDialog(Me)
         End Using
     End Sub
+
+    ''' <summary>
+    ''' A new article's warehouses: a click on the header of their check column (SKL_AKTIVNO, unsortable, no caption) sets
+    ''' every warehouse to the opposite of the first one's, CjenovnikForm's rule for its check column (GCVrati_MouseClick);
+    ''' a click on a row changes nothing here. The save registers the article in the checked warehouses.
+    ''' </summary>
+    Private Sub GCSklad_MouseClick(sender As Object, e As MouseEventArgs) Handles GCSklad.MouseClick
+        Dim gV As DevExpress.XtraGrid.Views.Grid.GridView = CType(GCSklad.FocusedView, DevExpress.XtraGrid.Views.Grid.GridView)
+        Dim hi As DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitInfo = gV.CalcHitInfo(New Point(e.X, e.Y))
+        If hi.RowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle OrElse hi.Column Is Nothing OrElse gV.RowCount = 0 Then Exit Sub
+        If hi.Column.FieldName <> "SKL_AKTIVNO" Then Exit Sub
+        Dim prvi As Object = gV.GetRowCellValue(0, hi.Column)
+        Dim state As Boolean = Not (prvi IsNot Nothing AndAlso Not IsDBNull(prvi) AndAlso CBool(prvi))
+        For i As Integer = 0 To gV.RowCount - 1
+            gV.SetRowCellValue(i, hi.Column, state)
+        Next
+    End Sub
 #End Region
 
 End Class

@@ -294,6 +294,13 @@ Partial Public Class FUFaktureForm
 
     Private Sub GVZagGVSta_MouseDown(sender As Object, e As MouseEventArgs) Handles GVZag.MouseDown, GVSta.MouseDown
         FaktureForm.PokaziMenuKolona(CType(sender, DevExpress.XtraGrid.Views.Grid.GridView), e)
+        ' A left press on the headers is where a drag of the invoice may start (GVZag_MouseMove, dragHitInfo), as on FaktureForm.
+        If sender Is GVZag AndAlso e.Button = MouseButtons.Left Then dragHitInfo = GVZag.CalcHitInfo(New Point(e.X, e.Y))
+    End Sub
+
+    ''' <summary>Dragging a header row carries the invoice as FaktureForm's headers do ("RMZ_ID|RMZ_SKLADISTE", Move).</summary>
+    Private Sub GVZag_MouseMove(sender As Object, e As MouseEventArgs) Handles GVZag.MouseMove
+        FaktureForm.PrevuciZaglavlje(GVZag, dragHitInfo, e)
     End Sub
 #End Region
 
