@@ -200,4 +200,11 @@ Partial Public Class PolitikeForm
         e.Cancel = True
     End Sub
 
+    ''' <summary>The policies' report by the action's name and a period (PolitikeIzvjestajForm, which prints RMPolitikeReport).</summary>
+    Private Sub btnIzvjestaj_Click(sender As Object, e As EventArgs) Handles btnIzvjestaj.Click
+        Using f As New PolitikeIzvjestajForm
+            f.ShowDialog(Me)
+        End Using
+    End Sub
+
 End Class

@@ -3,9 +3,10 @@ Imports System.Reflection
 Imports System.Windows.Forms
 Imports LineWin
 
-' Events of the seventh group reach the handlers written for them (issue 16): the article editor's warehouse grid. The
-' screen opens from MainForm's SIF page on JobsPOSTests' store with a second warehouse, and the stand-in cloud server
-' (stubs/CloudServer, in-process on 127.0.0.1) keeps the price list rows the article's save registers.
+' Events of the seventh group reach the handlers written for them (issue 16): the article editor's warehouse grid and
+' the policies' report button. The screens open from MainForm's SIF page on JobsPOSTests' store with a second
+' warehouse, and the stand-in cloud server (stubs/CloudServer, in-process on 127.0.0.1) keeps the price list rows the
+' article's save registers.
 Public Class Events7Tests
     Implements IDisposable
 
@@ -101,6 +102,45 @@ Public Class Events7Tests
         ' The warehouses' price list rows the save added (as JobsArtikliTests reads them).
         Assert.Equal("", skladistaZa("B100"))
         Assert.Equal("1,2", skladistaZa("B200"))
+    End Sub
+
+    ' SIF "Poslovne politike": the report button opens the policies' report dialog (PolitikeIzvjestajForm) with the
+    ' actions' names read from the service; its print without a name is the harmless mistake it refuses with one warning.
+    <Fact>
+    Public Sub PolicyReportButtonOpensTheReportDialogThatWantsAName()
+        Assert.Equal(0, ZatvoriPoruke(AddressOf JobsPOSTests.Ucitaj))
+        classPolitike.QueuePolitike_Stream(1)
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim p = JobsAlatiTests.Pokreni(Of PolitikeForm)(f, f.rpSIF, f.SIFPoslovnePolitike)
+            Dim dijalog As PolitikeIzvjestajForm = Nothing, nazivi As Object = Nothing, poruke As Integer = 0
+            Using t As New Timer With {.Interval = 100}
+                ' The dialog prints and closes after the tick; a message it shows meanwhile is counted and closed.
+                AddHandler t.Tick, Sub()
+                                       Dim m = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal)
+                                       If m Is Nothing OrElse m Is dijalog Then Exit Sub
+                                       If TypeOf m Is PolitikeIzvjestajForm Then
+                                           dijalog = CType(m, PolitikeIzvjestajForm)
+                                           nazivi = dijalog.cboNaziv.Properties.DataSource
+                                           m.BeginInvoke(New Action(Sub()
+                                                                        Klik(dijalog.btnPrintaj)
+                                                                        dijalog.Close()
+                                                                    End Sub))
+                                       Else
+                                           poruke += 1
+                                           m.Close()
+                                       End If
+                                   End Sub
+                t.Start()
+                Klik(p.btnIzvjestaj)
+                t.Stop()
+            End Using
+            Assert.NotNull(dijalog)
+            Assert.True(dijalog.IsDisposed)
+            Assert.IsType(Of DataTable)(nazivi)
+            Assert.Equal(1, poruke)
+            Klik(p.btnIzlaz)
+        End Using
     End Sub
 
     Private Shared Function skladistaZa(ByVal sifra As String) As String
