@@ -779,6 +779,22 @@ Partial Public Class FaktureForm
         KreirajKopijuDokumenta(True)
     End Sub
 
+    ' ---- Issue 16 (events no code handled), s10_ev ----
+    ''' <summary>
+    ''' The invoice to the health fund: UpitnaWebLink in its invoice mode ("Faktura") asks the period and has the service
+    ''' (CloudRMServisi3 Fakture_KreiranjeFaktureZavodu) fill the focused invoice for its warehouse (the tree's, or the
+    ''' invoice's under "all", as Servisi takes it); the invoice's lines are read again after it. No focused invoice, nothing.
+    ''' </summary>
+    Private Sub btnServisiFakturaZaZavod_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnServisiFakturaZaZavod.ItemClick
+        If GVZag.FocusedRowHandle < 0 Then Exit Sub
+        Dim sklad As Short = If(_Konto = 0, CShort(GVZag.GetFocusedRowCellValue(colRMZ_SKLADISTE)), _Konto)
+        Using f As New UpitnaWebLink With {.myPosiljalac = "Faktura", .myZagID = CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID)), .mySkladiste = sklad}
+            f.RefreshCallback = AddressOf PopulateCallBackPuniSTA
+            f.ShowDialog(Me)
+        End Using
+    End Sub
+    ' ---- end s10_ev ----
+
     ''' <summary>Prints every invoice of the grid at once, through FaktureZbirnoPrintForm as POSForm does.</summary>
     Private Sub btnZbirnoPrintanje_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnZbirnoPrintanje.ItemClick
         If gOnlineOffLine <> 1 Then

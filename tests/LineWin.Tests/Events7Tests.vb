@@ -3,8 +3,8 @@ Imports System.Reflection
 Imports System.Windows.Forms
 Imports LineWin
 
-' Events of the seventh group reach the handlers written for them (issue 16): the article editor's warehouse grid and
-' the policies' report button. The screens open from MainForm's SIF page on JobsPOSTests' store with a second
+' Events of the seventh group reach the handlers written for them (issue 16): the article editor's warehouse grid, the
+' policies' report button and the invoices' health fund invoice. The screens open from MainForm's SIF page on JobsPOSTests' store with a second
 ' warehouse, and the stand-in cloud server (stubs/CloudServer, in-process on 127.0.0.1) keeps the price list rows the
 ' article's save registers.
 Public Class Events7Tests
@@ -44,6 +44,29 @@ Public Class Events7Tests
         g.Rows.Add("1", "Namirnice", "1", "0", "0")
         grupe.WriteXml(Path.Combine(folder, "GrupeArtikala.xml"), XmlWriteMode.IgnoreSchema)
         Return folder
+    End Function
+
+    ' Runs the call; the dialog of type T it opens gets the action (after the tick, so that a message the action shows is
+    ' closed by a later tick) and is then closed; any other modal window is counted and closed. Gives that count.
+    Private Shared Function UDijalogu(Of T As Form)(ByVal poziv As Action, ByVal radnja As Action(Of T)) As Integer
+        Dim poruke As Integer = 0
+        Dim vidjeni As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
+        Using tm As New Timer With {.Interval = 100}
+            AddHandler tm.Tick, Sub()
+                                   Dim m = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal AndAlso Not vidjeni.Contains(x))
+                                   If m Is Nothing Then Exit Sub
+                                   vidjeni.Add(m)
+                                   If Not TypeOf m Is T Then poruke += 1 : m.Close() : Exit Sub
+                                   m.BeginInvoke(New Action(Sub()
+                                                                radnja(CType(m, T))
+                                                                If Not m.IsDisposed Then m.Close()
+                                                            End Sub))
+                               End Sub
+            tm.Start()
+            poziv()
+            tm.Stop()
+        End Using
+        Return poruke
     End Function
 
     ' A click on the grid control at a point of its view (the view's own coordinates, as MouseClick gives them).
@@ -113,33 +136,48 @@ Public Class Events7Tests
         Using f As New MainForm
             Dim h = f.Handle
             Dim p = JobsAlatiTests.Pokreni(Of PolitikeForm)(f, f.rpSIF, f.SIFPoslovnePolitike)
-            Dim dijalog As PolitikeIzvjestajForm = Nothing, nazivi As Object = Nothing, poruke As Integer = 0
-            Using t As New Timer With {.Interval = 100}
-                ' The dialog prints and closes after the tick; a message it shows meanwhile is counted and closed.
-                AddHandler t.Tick, Sub()
-                                       Dim m = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal)
-                                       If m Is Nothing OrElse m Is dijalog Then Exit Sub
-                                       If TypeOf m Is PolitikeIzvjestajForm Then
-                                           dijalog = CType(m, PolitikeIzvjestajForm)
-                                           nazivi = dijalog.cboNaziv.Properties.DataSource
-                                           m.BeginInvoke(New Action(Sub()
-                                                                        Klik(dijalog.btnPrintaj)
-                                                                        dijalog.Close()
-                                                                    End Sub))
-                                       Else
-                                           poruke += 1
-                                           m.Close()
-                                       End If
-                                   End Sub
-                t.Start()
-                Klik(p.btnIzvjestaj)
-                t.Stop()
-            End Using
+            Dim dijalog As PolitikeIzvjestajForm = Nothing, nazivi As Object = Nothing
+            Dim poruke = UDijalogu(Of PolitikeIzvjestajForm)(Sub() Klik(p.btnIzvjestaj),
+                                                             Sub(d)
+                                                                 dijalog = d
+                                                                 nazivi = d.cboNaziv.Properties.DataSource
+                                                                 Klik(d.btnPrintaj)
+                                                             End Sub)
             Assert.NotNull(dijalog)
             Assert.True(dijalog.IsDisposed)
             Assert.IsType(Of DataTable)(nazivi)
             Assert.Equal(1, poruke)
             Klik(p.btnIzlaz)
+        End Using
+    End Sub
+
+    ' The invoices' "invoice to the health fund" (services menu): with no invoice in the list nothing opens (the harmless
+    ' mistake); with two, the period dialog (UpitnaWebLink) opens in its invoice mode for the focused one and its warehouse.
+    <Fact>
+    Public Sub FaktureFormHealthFundInvoiceOpensThePeriodDialogForTheFocusedInvoice()
+        Dim zag As New DataTable("Zag")
+        zag.Columns.Add("RMZ_ID", GetType(Integer))
+        zag.Columns.Add("RMZ_SKLADISTE", GetType(Short))
+        zag.Columns.Add("RMZ_DOK", GetType(String))
+        Using f As New FaktureForm(VrsteDokumenata.MaloprodajneFakture, VrsteSkladista.MaloprodajnoSkladiste)
+            Dim h = f.Handle
+            ' Offline: the focused invoice's lines (read on a thread for a focused row) are not the test's.
+            gOnlineOffLine = 0
+            f.GCZag.DataSource = zag
+            Dim vidjeno As New List(Of String)
+            Dim klik = Sub() GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.btnServisiFakturaZaZavod, New Object() {Nothing})
+            Dim dijalog = Sub(d As UpitnaWebLink) vidjeno.Add(d.myPosiljalac & "|" & d.myZagID & "|" & d.mySkladiste)
+            Assert.Equal(0, UDijalogu(Of UpitnaWebLink)(klik, dijalog))
+            Assert.Empty(vidjeno)
+            zag.Rows.Add(31, 2S, "000001")
+            zag.Rows.Add(32, 3S, "000002")
+            f.GVZag.FocusedRowHandle = 1
+            Dim id = CStr(f.GVZag.GetRowCellValue(1, f.colRMZ_ID))
+            Assert.Equal(0, UDijalogu(Of UpitnaWebLink)(klik, dijalog))
+            Assert.Equal({"Faktura|" & id & "|" & If(id = "31", "2", "3")}, vidjeno.ToArray())
+            gOnlineOffLine = 1
+            ' The focused invoice's lines, read on a thread when the focus moved, come back before the screen goes.
+            Sacekaj(10)
         End Using
     End Sub
 
