@@ -162,6 +162,7 @@ Partial Public Class Store
         Dim podforma = Podforme(op, firma, ulaz) : If podforma IsNot Nothing Then Return podforma ' the documents' sub-dialogs (Podforme.vb)
         Dim podforma3 = Podforme3(op, firma, ulaz) : If podforma3 IsNot Nothing Then Return podforma3 ' the payment orders' sub-dialogs (Podforme3.vb)
         Dim podforma4 = Podforme4(op, firma, ulaz) : If podforma4 IsNot Nothing Then Return podforma4 ' sub-dialogs opened only from other screens (Podforme4.vb)
+        Dim podforma6 = Podforme6(op, firma, ulaz) : If podforma6 IsNot Nothing Then Return podforma6 ' the wholesale invoice screen's sub-dialogs (Podforme6.vb)
         ' The goods inquiries, worked out from the goods documents that Roba.vb keeps (Kartice.vb).
         Dim upit = RobniUpiti(op, firma, ulaz)
         If upit IsNot Nothing Then Return upit
