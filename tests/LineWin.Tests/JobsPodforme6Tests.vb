@@ -82,4 +82,58 @@ Public Class JobsPodforme6Tests
                   End Sub)
     End Sub
 
+    ''' <summary>The kept invoices' ids, oldest first, each given the fiscal receipt's number that the fiscal printing leaves on it (saved through the header's own save).</summary>
+    Private Shared Function Fiskalizirane(ByVal fak As FaktureForm, ParamArray brojevi As String()) As List(Of Integer)
+        Dim ids = Enumerable.Range(0, fak.GVZag.RowCount).Select(Function(i) CInt(fak.GVZag.GetRowCellValue(i, fak.colRMZ_ID))).OrderBy(Function(x) x).ToList()
+        For i = 0 To brojevi.Length - 1
+            Dim z As New classRMZag(ids(i))
+            z.P26_RMZ_BF = brojevi(i)
+            Dim poruka = ""
+            Assert.Equal(0, ZatvoriPoruke(Sub() Call New classRMSnimiZagAsync(False, z, "", "") With {.oldID = ids(i), .iTip = 1}.SnimiZagSync(poruka)))
+            Assert.Equal("", poruka)
+        Next
+        Return ids
+    End Function
+
+    ' The reversed receipt's pick (a new invoice's label "RF"): the buyer's fiscalized invoices of the warehouse; with no buyer
+    ' the list is empty and accepting keeps the dialog open; for K1 both invoices, and the second one's fiscal number picked
+    ' goes into the new invoice's RF field and makes it a complained invoice.
+    <Fact>
+    Public Sub ReversalPickListsTheBuyersFiscalizedInvoicesAndTakesTheChosenNumber()
+        NaGlavnoj(Sub(f)
+                      JobsAlatiTests.Faktura(f)
+                      Dim fak = JobsKnjizenjeTests.Fakture(f)
+                      ' A second invoice of K1 (its header).
+                      Klik(fak.btnNovoZaglavlje)
+                      Dim poruke = JobsAlatiTests.TekstoviPoruka(Sub()
+                                                                     JobsAlatiTests.Unesi(fak.txtKupac, "K1")
+                                                                     JobsAlatiTests.Unesi(fak.txtKontoPar, "2110")
+                                                                     JobsAlatiTests.Unesi(fak.txtObrJed, "1")
+                                                                     Klik(fak.btnSnimiZag)
+                                                                 End Sub)
+                      Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 2 AndAlso Enumerable.Range(0, 2).All(Function(i) CInt(fak.GVZag.GetRowCellValue(i, fak.colRMZ_ID)) > 0)), String.Join("/", poruke))
+                      Fiskalizirane(fak, "101", "102")
+                      Klik(fak.btnNovoZaglavlje)
+                      Assert.Equal(0, JobsServisTests.UDijalogu(Of FaktureSCHPregledForm)(Sub() Klik(fak.lblRF),
+                                                                                        Sub(d)
+                                                                                            Assert.Equal(0, d.gView.RowCount)
+                                                                                            Klik(d.btnPrihvati)
+                                                                                            Assert.False(d.IsDisposed)
+                                                                                            Klik(d.btnOtkazi)
+                                                                                        End Sub))
+                      Assert.Equal("", fak.txtRF.Text)
+                      ZatvoriPoruke(Sub() JobsAlatiTests.Unesi(fak.txtKupac, "K1"))
+                      JobsServisTests.UDijalogu(Of FaktureSCHPregledForm)(Sub() Klik(fak.lblRF),
+                                                                        Sub(d)
+                                                                            Assert.Equal({"101", "102"}, Enumerable.Range(0, d.gView.RowCount).Select(Function(i) CStr(d.gView.GetRowCellValue(i, "BrojFiskalnogIsjecka"))).ToArray())
+                                                                            d.gView.FocusedRowHandle = 1
+                                                                            Klik(d.btnPrihvati)
+                                                                        End Sub)
+                      Assert.Equal("102", fak.txtRF.Text)
+                      Assert.Equal(2, fak.ComboVrstaFakture.SelectedIndex)
+                      Klik(fak.btnOtkaziZag)
+                      ZatvoriPoruke(Sub() fak.Close())
+                  End Sub)
+    End Sub
+
 End Class
