@@ -136,4 +136,110 @@ Public Class JobsPodforme6Tests
                   End Sub)
     End Sub
 
+    ''' <summary>Runs the call; the advance invoices' dialog it opens gets radnja (once), each other modal window the answer yes (else it is closed); gives how many of those.</summary>
+    Private Shared Function SaAvansnim(ByVal poziv As Action, ByVal radnja As Action(Of FaktureSCHPregledForm)) As Integer
+        Dim n = 0, uradjeno = False
+        Dim greska As Exception = Nothing
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim m = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal)
+                                   If m Is Nothing OrElse (uradjeno AndAlso TypeOf m Is FaktureSCHPregledForm) Then Exit Sub
+                                   If TypeOf m Is FaktureSCHPregledForm Then
+                                       uradjeno = True
+                                       Try
+                                           radnja(CType(m, FaktureSCHPregledForm))
+                                       Catch ex As Exception
+                                           greska = ex
+                                           m.Close()
+                                       End Try
+                                       Exit Sub
+                                   End If
+                                   n += 1
+                                   Dim da = Dugme(m)
+                                   If da Is Nothing Then m.Close() Else da.PerformClick()
+                               End Sub
+            t.Start()
+            poziv()
+            t.Stop()
+        End Using
+        ' The header's background save answers the screen before the failure closes it.
+        If greska IsNot Nothing Then Sacekaj(30) : Throw New Exception("U dijalogu: " & greska.Message, greska)
+        Return n
+    End Function
+
+    ''' <summary>The message box's Yes button (Mono's names it by its text).</summary>
+    Private Shared Function Dugme(ByVal c As Control) As Button
+        For Each d As Control In c.Controls
+            Dim b = If(TypeOf d Is Button AndAlso (CType(d, Button).DialogResult = DialogResult.Yes OrElse d.Text.Replace("&", "") = "Yes"), CType(d, Button), Dugme(d))
+            If b IsNot Nothing Then Return b
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>A new header of K1 saved on the invoice list, of the kind given (0 invoice, 1 advance invoice).</summary>
+    Private Shared Sub NovoZaglavlje(ByVal fak As FaktureForm, ByVal vrsta As Integer, Optional ByVal radnja As Action(Of FaktureSCHPregledForm) = Nothing)
+        Dim prije = fak.GVZag.RowCount
+        Klik(fak.btnNovoZaglavlje)
+        ZatvoriPoruke(Sub() JobsAlatiTests.Unesi(fak.txtKupac, "K1"))
+        JobsAlatiTests.Unesi(fak.txtKontoPar, "2110")
+        JobsAlatiTests.Unesi(fak.txtObrJed, "1")
+        fak.ComboVrstaFakture.SelectedIndex = vrsta
+        Dim pitanja = SaAvansnim(Sub() Klik(fak.btnSnimiZag), If(radnja, Sub(d) d.Close()))
+        Assert.Equal(If(radnja Is Nothing, 0, 1), pitanja)
+        Assert.True(SacekajDok(Function() fak.GVZag.RowCount > prije AndAlso Enumerable.Range(0, fak.GVZag.RowCount).All(Function(i) CInt(fak.GVZag.GetRowCellValue(i, fak.colRMZ_ID)) > 0)))
+        ' The save's background reads (the new header's lines) answer before the next header is begun.
+        Sacekaj(10)
+    End Sub
+
+    ' The advance invoices offered on saving a buyer's new invoice (FaktureSCHPregledForm): K1's two advance invoices (the
+    ' first with the two lines) are listed; accepting none checked closes the list and the invoice is saved as it is; on the
+    ' next invoice the first advance invoice checked is reversed: a new advance invoice with father -14 and the lines
+    ' negated, which the list shows, and the advance invoice is no longer offered.
+    <Fact>
+    Public Sub NewInvoiceOffersTheBuyersAdvanceInvoicesAndReversesTheCheckedOne()
+        NaGlavnoj(Sub(f)
+                      Dim fak = JobsKnjizenjeTests.Fakture(f)
+                      ' An advance invoice with two lines (A1 2 x 10, A2 3 x 5), then a second one.
+                      NovoZaglavlje(fak, 1)
+                      Dim prva = CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID))
+                      Klik(fak.btnNovaStavka)
+                      For Each st In {({"A1", 2D, 10D}), ({"A2", 3D, 5D})}
+                          Assert.True(JobsAlatiTests.Unesi(fak.txtSifra, CStr(st(0))))
+                          Assert.True(SacekajDok(Function() IsNumeric(fak.lblSkladRaspolozivo.Text)))
+                          fak.ceKolicina.EditValue = st(1)
+                          JobsAlatiTests.Unesi(fak.ceKolicina, CStr(st(1)))
+                          fak.ceVPC.EditValue = st(2)
+                          JobsAlatiTests.Unesi(fak.ceVPC, CStr(st(2)))
+                          JobsKnjizenjeTests.Odgovori(Sub() Klik(fak.btnSnimiSta))
+                      Next
+                      Assert.True(SacekajDok(Function() fak.GVSta.RowCount = 2) AndAlso SacekajStavke(fak.GVSta))
+                      Klik(fak.btnOtkaziSta)
+                      NovoZaglavlje(fak, 1)
+                      Assert.Equal(2, CInt(New classRMZag().PostojiLiAvansnaFaktura(1, "K1", Today)))
+                      ' None checked: the list closes.
+                      NovoZaglavlje(fak, 0, Sub(d)
+                                                Assert.Equal(2, d.gView.RowCount)
+                                                Klik(d.btnPrihvati)
+                                            End Sub)
+                      Assert.Equal(3, fak.GVZag.RowCount)
+                      Assert.Equal(2, CInt(New classRMZag().PostojiLiAvansnaFaktura(1, "K1", Today)))
+                      Dim iznos = 0D
+                      NovoZaglavlje(fak, 0, Sub(d)
+                                                Dim red = Enumerable.Range(0, d.gView.RowCount).First(Function(i) CInt(d.gView.GetRowCellValue(i, "ID")) = prva)
+                                                iznos = CDec(d.gView.GetRowCellValue(red, "IZNOS"))
+                                                JobsPOSTests.Polje(Of GridCheckMarkSelection)(d, "_selektiranO").SelectRow(red, True)
+                                                Klik(d.btnPrihvati)
+                                            End Sub)
+                      Assert.Equal(40.95D, iznos)
+                      Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 5))
+                      Dim storno = Enumerable.Range(0, 5).Single(Function(i) CInt(fak.GVZag.GetRowCellValue(i, fak.colRMZ_OTAC_ID)) = -14)
+                      Assert.Equal("Avansna faktura", fak.GVZag.GetRowCellValue(storno, fak.colRMZ_PodVD))
+                      fak.GVZag.FocusedRowHandle = storno
+                      Assert.True(SacekajDok(Function() fak.GVSta.RowCount = 2))
+                      Assert.Equal({-3D, -2D}, Enumerable.Range(0, 2).Select(Function(i) CDec(fak.GVSta.GetRowCellValue(i, fak.colRMS_IZLAZ))).OrderBy(Function(x) x).ToArray())
+                      Assert.Equal(1, CInt(New classRMZag().PostojiLiAvansnaFaktura(1, "K1", Today)))
+                      ZatvoriPoruke(Sub() fak.Close())
+                  End Sub)
+    End Sub
+
 End Class
