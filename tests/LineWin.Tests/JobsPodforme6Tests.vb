@@ -9,7 +9,7 @@ Imports LineWin
 Public Class JobsPodforme6Tests
     Implements IDisposable
 
-    Private ReadOnly server As CloudServer.Server
+    Private server As CloudServer.Server
 
     Public Sub New()
         Prijavi()
@@ -238,6 +238,54 @@ Public Class JobsPodforme6Tests
                       Assert.True(SacekajDok(Function() fak.GVSta.RowCount = 2))
                       Assert.Equal({-3D, -2D}, Enumerable.Range(0, 2).Select(Function(i) CDec(fak.GVSta.GetRowCellValue(i, fak.colRMS_IZLAZ))).OrderBy(Function(x) x).ToArray())
                       Assert.Equal(1, CInt(New classRMZag().PostojiLiAvansnaFaktura(1, "K1", Today)))
+                      ZatvoriPoruke(Sub() fak.Close())
+                  End Sub)
+    End Sub
+
+    ' An invoice's lines from a calculation (the list's service "from calculations" -> ResponseForm): the warehouse's kept
+    ' calculation K-1 of K1 (A1 10, A2 20; seeded as the calculations' screen keeps it) is listed; its lines shown; accepting
+    ' none checked is warned and the dialog stays; both lines checked become the invoice's lines with the calculation's prices.
+    <Fact>
+    Public Sub InvoiceTakesTheCheckedLinesOfTheWarehousesCalculation()
+        Dim folder = JobsKnjizenjeTests.Podaci()
+        Dim ds As New DataSet("Robno")
+        Dim zag = ds.Tables.Add("tblRMZag")
+        For Each k In {"RMZ_ID", "RMZ_SKLADISTE", "RMZ_VD"}
+            zag.Columns.Add(k, GetType(Integer))
+        Next
+        zag.Columns.Add("RMZ_DOK") : zag.Columns.Add("RMZ_DATDOK", GetType(Date)) : zag.Columns.Add("RMZ_PARTNER")
+        zag.Rows.Add(900, 1, 61, "K-1", Today, "K1")
+        Dim sta = ds.Tables.Add("tblRMSta")
+        sta.Columns.Add("RMS_ID", GetType(Integer)) : sta.Columns.Add("RMZ_ID", GetType(Integer)) : sta.Columns.Add("RMS_SIFRA")
+        For Each k In {"RMS_ULAZ", "RMS_NC", "RMS_VPC", "RMS_MPC"}
+            sta.Columns.Add(k, GetType(Decimal))
+        Next
+        sta.Rows.Add(901, 900, "A1", 10D, 8D, 10D, 11.7D)
+        sta.Rows.Add(902, 900, "A2", 20D, 4D, 5D, 5.85D)
+        ds.WriteXml(IO.Path.Combine(folder, "Robno.xml"), XmlWriteMode.WriteSchema)
+        server.Stop()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, folder, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+        NaGlavnoj(Sub(f)
+                      Dim fak = JobsKnjizenjeTests.Fakture(f)
+                      NovoZaglavlje(fak, 0)
+                      Dim poruke = JobsServisTests.UDijalogu(Of ResponseForm)(Sub() JobsDokumenti2Tests.KlikStavke(fak.btnSerisizKalkulacija),
+                                                                            Sub(d)
+                                                                                Assert.Equal(1, d.GView.RowCount)
+                                                                                Assert.Equal("K-1|Kupac d.o.o.", d.GView.GetRowCellValue(0, "RMZ_DOK") & "|" & d.GView.GetRowCellValue(0, "P_NAZIV"))
+                                                                                d.GView.FocusedRowHandle = 0
+                                                                                Klik(d.btnPrihvati)
+                                                                                Assert.True(SacekajDok(Function() d.GVSta.RowCount = 2))
+                                                                                d.GVSta.ClearSelection()
+                                                                                Klik(d.btnPrihvati)
+                                                                                Assert.False(d.IsDisposed)
+                                                                                d.GVSta.SelectRow(0) : d.GVSta.SelectRow(1)
+                                                                                Klik(d.btnPrihvati)
+                                                                            End Sub)
+                      Assert.Equal(1, poruke)
+                      Assert.True(SacekajDok(Function() fak.GVSta.RowCount = 2))
+                      Dim redovi = Enumerable.Range(0, 2).Select(Function(i) fak.GVSta.GetRowCellValue(i, fak.colRMS_SIFRA) & "|" & CDec(fak.GVSta.GetRowCellValue(i, fak.colRMS_IZLAZ)) & "|" & CDec(fak.GVSta.GetRowCellValue(i, fak.colRMS_IZLAZVPV)))
+                      Assert.Equal({"A1|10|100", "A2|20|100"}, redovi.OrderBy(Function(x) x).ToArray())
                       ZatvoriPoruke(Sub() fak.Close())
                   End Sub)
     End Sub
