@@ -165,6 +165,7 @@ Partial Public Class Store
         Dim podforma5 = Podforme5(op, firma, ulaz) : If podforma5 IsNot Nothing Then Return podforma5 ' the calculations' sub-dialogs (Podforme5.vb)
         Dim podforma7 = Podforme7(op, firma, ulaz) : If podforma7 IsNot Nothing Then Return podforma7 ' the supplier price lists' own price list and min/max, a list's labels (Podforme7.vb)
         Dim podforma8 = Podforme8(op, firma, ulaz) : If podforma8 IsNot Nothing Then Return podforma8 ' the FEFO book's global change and daily control, the dynamic plan (Podforme8.vb)
+        Dim podforma6 = Podforme6(op, firma, ulaz) : If podforma6 IsNot Nothing Then Return podforma6 ' the wholesale invoice screen's sub-dialogs (Podforme6.vb)
         ' The goods inquiries, worked out from the goods documents that Roba.vb keeps (Kartice.vb).
         Dim upit = RobniUpiti(op, firma, ulaz)
         If upit IsNot Nothing Then Return upit
