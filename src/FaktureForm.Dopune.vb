@@ -779,7 +779,6 @@ Partial Public Class FaktureForm
         KreirajKopijuDokumenta(True)
     End Sub
 
-    ' ---- Issue 16 (events no code handled), s10_ev ----
     ''' <summary>
     ''' The invoice to the health fund: UpitnaWebLink in its invoice mode ("Faktura") asks the period and has the service
     ''' (CloudRMServisi3 Fakture_KreiranjeFaktureZavodu) fill the focused invoice for its warehouse (the tree's, or the
@@ -793,7 +792,6 @@ Partial Public Class FaktureForm
             f.ShowDialog(Me)
         End Using
     End Sub
-    ' ---- end s10_ev ----
 
     ''' <summary>Prints every invoice of the grid at once, through FaktureZbirnoPrintForm as POSForm does.</summary>
     Private Sub btnZbirnoPrintanje_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnZbirnoPrintanje.ItemClick
