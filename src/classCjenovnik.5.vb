@@ -423,7 +423,9 @@ Partial Public Class classCjenovnik
             ds = New DataSet()
 
             Dim fajlFullPath As String = My.Computer.FileSystem.SpecialDirectories.Temp & "\"
-            fajlFullPath = fajlFullPath & "tblSkladCijene.zip"
+            ' Named for this process and thread: a load running beside it (the start's background load, another
+            ' instance of the program) writes and deletes its own zip and unzipped XML, not this one's.
+            fajlFullPath = fajlFullPath & "tblSkladCijene" & System.Diagnostics.Process.GetCurrentProcess().Id & "_" & Threading.Thread.CurrentThread.ManagedThreadId & ".zip"
 
             Dim sFile As New FileStream(fajlFullPath, FileMode.Create)
             Dim buf(2047) As Byte
@@ -608,7 +610,9 @@ Partial Public Class classCjenovnik
             ds = New DataSet()
 
             Dim fajlFullPath As String = My.Computer.FileSystem.SpecialDirectories.Temp & "\"
-            fajlFullPath = fajlFullPath & "tblSkladCijene.zip"
+            ' Named for this process and thread: a load running beside it (the start's background load, another
+            ' instance of the program) writes and deletes its own zip and unzipped XML, not this one's.
+            fajlFullPath = fajlFullPath & "tblSkladCijene" & System.Diagnostics.Process.GetCurrentProcess().Id & "_" & Threading.Thread.CurrentThread.ManagedThreadId & ".zip"
 
             Dim sFile As New FileStream(fajlFullPath, FileMode.Create)
             Dim buf(2047) As Byte

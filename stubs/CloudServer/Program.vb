@@ -85,6 +85,9 @@ Public Class Server
             Dim izlaz = If(_signIn.Obradi(op, ulaz), _store.Obradi(op, ulaz))
             Console.WriteLine(op.Contract & "." & op.Name)
             tijelo = Soap.Odgovor(op, envelopeNs, izlaz)
+            ' A one-way operation is answered as WCF does, 202 without a body: given a SOAP body, Mono's client lost the
+            ' answer more often under load and waited out its send timeout (OznaciAvansnuFakturuStorniranom).
+            If op.IsOneWay Then tijelo = New Byte() {} : status = 202
         Catch ex As Exception
             Console.Error.WriteLine("fault: " & ex.ToString())
             tijelo = Soap.Greska(envelopeNs, ex.Message)
@@ -98,6 +101,8 @@ Public Class Server
             ctx.Response.Close()
         Catch ex As ObjectDisposedException When Not _listener.IsListening
             ' Stopped while answering (a caller's background call): that caller gets no reply.
+        Catch ex As IO.IOException
+            ' The caller hung up (its channel aborted): it gets no reply, and the test process it runs in goes on.
         End Try
     End Sub
 

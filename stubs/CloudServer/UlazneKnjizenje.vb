@@ -117,6 +117,8 @@ Partial Public Class Store
         ' The supplier's line carries the invoice's VAT for the KUF.
         Dim dobavljac = dodaj(Tekst(firmaRed, "KontoDobavljacBHPravno"), 0D, bruto)
         dobavljac("GKM_PDVOSNOVICAULAZ") = bruto - pdvDa - pdvNe : dobavljac("GKM_PDVIZNOS") = pdvDa
+        ' In the supplier's KUF book (P_PDVKNJIGAKUF), as the program's own imports book a supplier's line (GKImportKIF).
+        dobavljac("GKM_PDVKNJIGA") = Val(Tekst(Red(firma, "Partneri", "P_SIFRA", partner), "P_PDVKNJIGAKUF"))
         If Not uf.Tables.Contains("Knjizene") Then
             Dim t = uf.Tables.Add("Knjizene")
             t.Columns.Add("RMZ_ID", GetType(Integer)) : t.Columns.Add("RMZ_VN") : t.Columns.Add("RMZ_NALOG") : t.Columns.Add("RMZ_DATNALOG", GetType(Date))

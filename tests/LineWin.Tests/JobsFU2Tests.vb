@@ -24,7 +24,7 @@ Public Class JobsFU2Tests
     ' What the posting of invoices starts from (JobsKnjizenjeTests), and for the incoming ones: the supplier D1, the
     ' suppliers' (type 153), input VAT and two cost accounts, two services bought with their cost account, the order
     ' type 20 and the company's suppliers' account.
-    Private Shared Function Podaci() As String
+    Friend Shared Function Podaci() As String
         Dim folder = JobsKnjizenjeTests.Podaci()
         Dim dodaj = Sub(porodica As String, redovi As Object()())
                         Dim datoteka = Path.Combine(folder, porodica & ".xml")
@@ -73,7 +73,7 @@ Public Class JobsFU2Tests
     ''' warning), which the screen's option 3 then asks for (2700 proposed, accepted); the posting dialog warns once
     ''' without the order's number. The posted invoice leaves the list.
     ''' </summary>
-    Private Shared Sub ProknjizenaUlazna(ByVal f As MainForm)
+    Friend Shared Sub ProknjizenaUlazna(ByVal f As MainForm)
         Dim u = JobsKnjizenjeTests.Pokreni(Of UlazneFaktureForm)(f, f.rpFU, f.btnUlazneFakture)
         Klik(u.btnNovi)
         u.txtBrojRacuna.Text = "UR-1"
@@ -231,7 +231,7 @@ Public Class JobsFU2Tests
     End Sub
 
     ''' <summary>Runs the call with the language that the main window's language menu sets (its default), which the test's hidden main window never builds; the reports read it.</summary>
-    Private Shared Sub UJeziku(ByVal poziv As Action)
+    Friend Shared Sub UJeziku(ByVal poziv As Action)
         Dim jezik = gLanguage
         gLanguage = "Bosanski"
         Try
