@@ -701,6 +701,8 @@ Partial Public Class POSForm
         If Not radOnemogucen Then GCArtikli.DataSource = classCjenovnik.PopulateArtikliPOS_LINQ(GetKasa.Skladiste)
         isLoading = False
         If Not radOnemogucen Then PostaviPraznogKupca()
+        ' No receipt is open yet: free mode, in which a receipt may be reloaded (from a pro-forma, memory or by BF).
+        bSlobodniRezim = True
     End Sub
 
     ''' <summary>
@@ -727,6 +729,8 @@ Partial Public Class POSForm
         End If
         clPOSK.Dispose()
         If zagID <= 0 Then Exit Sub
+        ' A receipt made from a pro-forma (RacunIzPredracunaProc) is linked to it once saved, under the saved receipt's id.
+        If izPredracuna_RMZID > 0 Then PoveziPredracunSaOvomFakturom(zagID, izPredracuna_RMZID) : izPredracuna_RMZID = 0
         Dim strErr As String = ""
         If FiskVrstaG = FiskalniPrinter.DOS Then PrintRacuna_DOS(noviDok, strErr, 0D)
         If fswIn IsNot Nothing Then PrintRacuna_Fiskalni(zagID, noviDok, strErr)
@@ -735,6 +739,7 @@ Partial Public Class POSForm
         PostaviIznos(0D)
         ClearSta(True)
         PostaviPraznogKupca()
+        bSlobodniRezim = True
     End Sub
 
     Private Sub btnPrint_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPrint.ItemClick

@@ -157,6 +157,7 @@ Partial Public Class Store
         ' The service advance invoices' lists, reversal marks and links (Avansne.vb).
         Dim avansne = AvansneFakture(op, firma, ulaz) : If avansne IsNot Nothing Then Return avansne
         Dim predracun = PredracunFakture(op, firma, ulaz) : If predracun IsNot Nothing Then Return predracun ' an invoice's pro-forma link (PredracunFakture.vb)
+        Dim izPredracuna = PredracunKase(op, firma, ulaz) : If izPredracuna IsNot Nothing Then Return izPredracuna ' a till's receipt from a pro-forma (PredracunKase.vb)
         ' The consolidated supplier order made from the customer orders and the supplier order's proposing wizards (Narudzbe.vb).
         Dim zbirne = ZbirneNarudzbe(op, firma, ulaz) : If zbirne IsNot Nothing Then Return zbirne
         Dim izvjestaj2 = Izvjestaji2(op, firma, ulaz) : If izvjestaj2 IsNot Nothing Then Return izvjestaj2 ' The posted orders' lines and the articles' sales (Izvjestaji2.vb).

@@ -3,9 +3,9 @@ Imports System.Windows.Forms
 Imports LineWin
 
 ' The invoices against pro-formas (AL page, ALKontole_FaktPred -> FakturePredacuniKontrola) once an invoice is linked to the
-' pro-forma it was made from: the link is the one the program sends (classPOSKasa.PoveziPredracunIzPOSa, CloudRMPOS2
-' OznaciPredracunIzPOSa), which the stand-in cloud server keeps on the pro-forma (PredracunFakture.vb). The start and seed are
-' JobsKnjizenjeTests' (warehouse 1, buyer K1, A1 and A2), so that the invoice and the pro-formas are saved on their screens.
+' pro-forma it was made from: the link is the one the retail till sends for a receipt made from a pro-forma
+' (classPOSKasa.PoveziPredracunIzPOSa, CloudRMPOS2 OznaciPredracunIzPOSa), which the stand-in cloud server keeps on the
+' pro-forma (PredracunFakture.vb); the till's seed is JobsPOSTests' (warehouse 2, till 1), the other test's JobsKnjizenjeTests'.
 ' Also the KUF book of a posted incoming invoice: its supplier's (UlazneKnjizenje.vb).
 Public Class JobsOstalo3Tests
     Implements IDisposable
@@ -22,50 +22,93 @@ Public Class JobsOstalo3Tests
         server.Stop()
     End Sub
 
-    ''' <summary>A pro-forma of K1 saved on the VP page's pro-formas (FaktureForm from btnVPPredracuni); gives its id.</summary>
-    Private Shared Function Predracun(ByVal f As MainForm) As Integer
-        Dim fak = JobsKnjizenjeTests.Fakture(f, f.rpVP, f.btnVPPredracuni)
-        Dim prije = fak.GVZag.RowCount
-        Klik(fak.btnNovoZaglavlje)
-        JobsKnjizenjeTests.Odgovori(Sub()
-                                        JobsKnjizenjeTests.Unesi(fak.txtKupac, "K1")
-                                        JobsKnjizenjeTests.Unesi(fak.txtKontoPar, "2110")
-                                        JobsKnjizenjeTests.Unesi(fak.txtObrJed, "1")
-                                        Klik(fak.btnSnimiZag)
-                                    End Sub)
-        Assert.True(SacekajDok(Function() fak.GVZag.RowCount = prije + 1 AndAlso CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID)) > 0))
-        Dim id = CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID))
-        Sacekaj(10)
-        ZatvoriPoruke(Sub() fak.Close())
-        Return id
-    End Function
-
     ''' <summary>The ids of a grid's rows (RMZ_ID).</summary>
     Private Shared Function Idovi(ByVal gv As DevExpress.XtraGrid.Views.Grid.GridView) As Integer()
         Return Enumerable.Range(0, gv.RowCount).Select(Function(i) CInt(gv.GetRowCellValue(i, "RMZ_ID"))).ToArray()
     End Function
 
-    ' A posted wholesale invoice of K1 and two pro-formas of K1, the first linked to the invoice as the till links it: the
-    ' control lists the invoice with that pro-forma only; the other way round (Obrnuto) both pro-formas, the linked one
-    ' with the invoice and the one never invoiced with none.
+    ''' <summary>Clicks a bar item of the till with InputBox's answer typed into the modal window it opens (OK).</summary>
+    Private Shared Sub KlikniSaOdgovorom(ByVal dugme As Object, ByVal odgovor As String)
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim m = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal)
+                                   If m Is Nothing Then Return
+                                   Dim sve As Func(Of Control, IEnumerable(Of Control)) = Nothing
+                                   sve = Function(c) c.Controls.Cast(Of Control)().SelectMany(Function(d) {d}.Concat(sve(d)))
+                                   Dim tb = sve(m).OfType(Of TextBox)().FirstOrDefault()
+                                   Dim ok = sve(m).OfType(Of Button)().FirstOrDefault(Function(x) x.DialogResult = DialogResult.OK OrElse x.Text.Replace("&", "").ToUpper() = "OK")
+                                   If tb Is Nothing OrElse ok Is Nothing Then m.Close() : Return
+                                   tb.Text = odgovor
+                                   ok.PerformClick()
+                               End Sub
+            t.Start()
+            dugme.GetType().GetMethod("PerformClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dugme, New Object() {Nothing})
+            t.Stop()
+        End Using
+    End Sub
+
+    ' MP "POS kasa": two retail pro-formas of the till's lines (milk and two breads), saved as the till saves a bill
+    ' (SnimiRacunSync); "from pro-forma" with the receipt still open is refused, once it is sold with no number loads
+    ' nothing, with the first's number its two lines, whose sale is linked to it (PoveziPredracunIzPOSa): the
+    ' invoices-against-pro-formas control lists the first sale with no pro-forma and the second with that one only; the
+    ' other way round (Obrnuto) the linked one with the second sale and the other with none.
     <Fact>
     Public Sub InvoiceMadeFromAProFormaIsListedWithItAndTheOtherWayRound()
-        JobsKnjizenjeTests.Sifre()
+        server.Stop()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, JobsPOSTests.Podaci(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
         Dim staro = GL_PRO
         GL_PRO = 1
+        Const kljuc As String = "Software\lorneTra\LineWin"
+        Using rk = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(kljuc)
+            rk.SetValue("ELPOSProdavnica", "2") : rk.SetValue("ELPOSKasa", "1")
+        End Using
         Try
+            Assert.Equal(0, ZatvoriPoruke(Sub()
+                                              JobsPOSTests.Ucitaj()
+                                              InicijalizacijaPosKase()
+                                          End Sub))
             Using f As New MainForm
                 Dim h = f.Handle
-                JobsKnjizenjeTests.ProknjizenaVPFaktura(f)
-                Dim povezan = Predracun(f)
-                Dim slobodan = Predracun(f)
-                Dim p = JobsAlatiTests.Pokreni(Of FakturePredacuniKontrola)(f, f.rpALATI, f.ALKontole_FaktPred)
-                Dim faktura = Idovi(p.GVFAZ).Single()
-                p.Close()
-                classPOSKasa.PoveziPredracunIzPOSa(faktura, povezan)
+                Dim kasa = Otvori(Of POSForm)(f, f.rpMP, f.btnMPPOS)
+                Assert.Equal(0, ZatvoriPoruke(Sub() JobsPOSTests.Ucitana(kasa)))
+                GetType(Control).GetMethod("OnGotFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(kasa.txtSifra, New Object() {EventArgs.Empty})
+                For Each a In {Tuple.Create("A1", 1D), Tuple.Create("A2", 2D)}
+                    kasa.ceKolicina.EditValue = a.Item2
+                    JobsPOSTests.Unesi(kasa.txtSifra, a.Item1)
+                Next
+                Dim stavke = CType(kasa.GCC.DataSource, DataTable).Copy()
+                Dim brojevi As New List(Of String), predracuni As New List(Of Integer)
+                For i = 1 To 2
+                    Dim dok = ""
+                    Dim np = classNaciniPlacanja.VratiDefaultNacinPlacanja(VrsteSkladista.MaloprodajnoSkladiste)
+                    np.Rows(0)("NP_RMZ_ID") = NewInt() : np.Rows(0)("RMZ_UPLATA") = 4D : np.AcceptChanges()
+                    predracuni.Add(New classPOSKasa().SnimiRacunSync(JobsPOSTests.Polje(Of KupacPrimalacStrukturaPOS)(kasa, "myKupac"), stavke.Copy(), np,
+                                                                2, 1, "", "", 0, VrsteDokumenata.MaloprodajniPredracuni, 0, 0, dok, 0, "", "", "", Nothing, 0D, -1))
+                    brojevi.Add(dok)
+                Next
+                Dim povezan = predracuni(0), slobodan = predracuni(1)
+                Assert.True(povezan > 0 AndAlso slobodan > 0 AndAlso brojevi(0) <> "" AndAlso brojevi(0) <> brojevi(1))
+                Dim klikni = Sub(dugme As Object) dugme.GetType().GetMethod("PerformClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dugme, New Object() {Nothing})
 
-                p = JobsAlatiTests.Pokreni(Of FakturePredacuniKontrola)(f, f.rpALATI, f.ALKontole_FaktPred)
-                Assert.Equal({faktura}, Idovi(p.GVFAZ))
+                ' A receipt is open: "close the current receipt" (LR 2823), and its sale frees the till.
+                Assert.Equal(1, ZatvoriPoruke(Sub() klikni(kasa.btnIzPredracuna)))
+                Assert.Equal(0, ZatvoriPoruke(Sub() klikni(kasa.btnPrint)))
+                Dim prodaja = JobsPOSTests.Polje(Of Integer)(kasa, "zagID")
+                KlikniSaOdgovorom(kasa.btnIzPredracuna, "")
+                Assert.Equal(0, CType(kasa.GCC.DataSource, DataTable).Rows.Count)
+                KlikniSaOdgovorom(kasa.btnIzPredracuna, brojevi(0))
+                Dim ucitano = CType(kasa.GCC.DataSource, DataTable)
+                Assert.Equal({"A1", "A2"}, ucitano.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("RMS_SIFRA"))).ToArray())
+                Assert.Equal(0, ZatvoriPoruke(Sub() klikni(kasa.btnPrint)))
+                Dim faktura = JobsPOSTests.Polje(Of Integer)(kasa, "zagID")
+                Assert.True(prodaja > 0 AndAlso faktura > prodaja)
+                kasa.Close()
+
+                Dim p = JobsAlatiTests.Pokreni(Of FakturePredacuniKontrola)(f, f.rpALATI, f.ALKontole_FaktPred)
+                Assert.Equal({prodaja, faktura}, Idovi(p.GVFAZ))
+                Assert.Empty(Idovi(p.GVPRED))
+                p.GVFAZ.FocusedRowHandle = 1
                 Assert.Equal({povezan}, Idovi(p.GVPRED))
                 Assert.Equal(faktura, CInt(p.GVPRED.GetRowCellValue(0, "RMZ_OTAC_ID")))
                 p.chkObrnuto.Checked = True
@@ -78,6 +121,8 @@ Public Class JobsOstalo3Tests
             End Using
         Finally
             GL_PRO = staro
+            Microsoft.Win32.Registry.CurrentUser.OpenSubKey(kljuc, True)?.DeleteValue("ELPOSProdavnica", False)
+            Microsoft.Win32.Registry.CurrentUser.OpenSubKey(kljuc, True)?.DeleteValue("ELPOSKasa", False)
         End Try
     End Sub
 
