@@ -103,16 +103,12 @@ Partial Public Class Store
         Next
         Dim poslano = TryCast(ulaz("DSSource"), DataSet)
         SyncLock _lock
-            Dim artikli = Kept(firma, "Artikli", False)
-            Dim artikal = Function(sifra As String) If(artikli Is Nothing OrElse artikli.Tables.Count = 0 OrElse Not artikli.Tables(0).Columns.Contains("ART_SIFRA"), Nothing,
-                                                        artikli.Tables(0).Rows.Cast(Of DataRow)().FirstOrDefault(Function(a) Convert.ToString(a("ART_SIFRA")) = sifra))
-            Dim polje = Function(a As DataRow, k As String) If(a Is Nothing OrElse Not a.Table.Columns.Contains(k), "", Convert.ToString(a(k)))
             If poslano IsNot Nothing AndAlso poslano.Tables.Count > 0 Then
                 For Each r As DataRow In poslano.Tables(0).Rows
                     Dim sifra = Convert.ToString(r("SIFRA"))
-                    Dim a = artikal(sifra)
+                    Dim a = Red(firma, "Artikli", "ART_SIFRA", sifra)
                     Dim redovna = If(IsDBNull(r("RCIJENA")), 0D, CDec(r("RCIJENA"))), akcijska = If(IsDBNull(r("ACIJENA")), 0D, CDec(r("ACIJENA")))
-                    t.Rows.Add(sifra, r("NAZIV"), r("BARKOD"), polje(a, "ART_KATBR"), polje(a, "ART_JM"), redovna, akcijska, If(redovna = 0D, 0D, Math.Round((1D - akcijska / redovna) * 100D, 2)))
+                    t.Rows.Add(sifra, r("NAZIV"), r("BARKOD"), Tekst(a, "ART_KATBR"), Tekst(a, "ART_JM"), redovna, akcijska, If(redovna = 0D, 0D, Math.Round((1D - akcijska / redovna) * 100D, 2)))
                 Next
             End If
         End SyncLock

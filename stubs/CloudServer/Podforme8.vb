@@ -51,13 +51,11 @@ Partial Public Class Store
                 Next
                 SyncLock _lock
                     Dim robno = Kept(firma, "Robno", True)
-                    Dim artikli = Kept(firma, "Artikli", False)
-                    Dim naziv = Function(sifra As Object) If(artikli Is Nothing OrElse artikli.Tables.Count = 0, "", artikli.Tables(0).Rows.Cast(Of DataRow)().Where(Function(x) s(x("ART_SIFRA")) = s(sifra)).Select(Function(x) s(x("ART_NAZIV"))).FirstOrDefault())
                     For Each z As DataRow In RobnaTabela(robno, "tblRMZag").Rows
                         If IsDBNull(z("RMZ_DATDOK")) OrElse CDate(z("RMZ_DATDOK")).Date <> CDate(ulaz("Datum")).Date Then Continue For
                         For Each r In RobnaTabela(robno, "tblRMSta").Select("RMZ_ID = " & CInt(z("RMZ_ID")))
                             t.Rows.Add(z("RMZ_ID"), s(z("RMZ_SKLADISTE")), s(z("RMZ_VD")), z("RMZ_DOK"), z("RMZ_DATDOK"), NazivPartnera(firma, z("RMZ_PARTNER")), s(z("RMZ_VD")),
-                                       r("RMS_ID"), r("RMS_ULAZ"), r("RMS_IZLAZ"), r("RMS_ROK"), "", r("RMS_SIFRA"), naziv(r("RMS_SIFRA")))
+                                       r("RMS_ID"), r("RMS_ULAZ"), r("RMS_IZLAZ"), r("RMS_ROK"), "", r("RMS_SIFRA"), Tekst(Red(firma, "Artikli", "ART_SIFRA", r("RMS_SIFRA")), "ART_NAZIV"))
                         Next
                     Next
                 End SyncLock

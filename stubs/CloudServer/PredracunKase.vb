@@ -18,11 +18,10 @@ Partial Public Class Store
                     If Not t.Columns.Contains(c.ColumnName) Then t.Columns.Add(c.ColumnName, c.DataType)
                 Next
                 Dim dodaj = Sub(porodica As String, kljuc As String, vrijednost As Object, kolone As String())
-                                Dim k = Kept(firma, porodica, False)
-                                Dim red = If(k Is Nothing OrElse k.Tables.Count = 0, Nothing, k.Tables(0).Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) Convert.ToString(r(kljuc)) = Convert.ToString(vrijednost)))
+                                Dim nadjen = Red(firma, porodica, kljuc, vrijednost)
                                 For Each ime In kolone
                                     If Not t.Columns.Contains(ime) Then t.Columns.Add(ime)
-                                    If red IsNot Nothing AndAlso red.Table.Columns.Contains(ime) Then t.Rows(t.Rows.Count - 1)(ime) = red(ime)
+                                    If nadjen IsNot Nothing AndAlso nadjen.Table.Columns.Contains(ime) Then t.Rows(t.Rows.Count - 1)(ime) = nadjen(ime)
                                 Next
                             End Sub
                 For Each s In sta.Rows.Cast(Of DataRow)().Where(Function(r) Not IsDBNull(r("RMZ_ID")) AndAlso CInt(r("RMZ_ID")) = CInt(z("RMZ_ID")))
