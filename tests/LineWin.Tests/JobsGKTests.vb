@@ -70,7 +70,7 @@ Public Class JobsGKTests
     End Function
 
     ''' <summary>A command of the main window's status bar, clicked as a person clicks it.</summary>
-    Private Shared Sub KlikniStatus(ByVal f As MainForm, ByVal komanda As Object)
+    Friend Shared Sub KlikniStatus(ByVal f As MainForm, ByVal komanda As Object)
         Dim h = f.Handle
         f.RibbonStatusBar1.Items.Cast(Of ToolStripItem)().First(Function(ti) ti.Text = komanda.Caption).PerformClick()
     End Sub
