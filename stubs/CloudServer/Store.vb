@@ -156,6 +156,7 @@ Partial Public Class Store
         If knjizeno IsNot Nothing Then Return knjizeno
         ' The service advance invoices' lists, reversal marks and links (Avansne.vb).
         Dim avansne = AvansneFakture(op, firma, ulaz) : If avansne IsNot Nothing Then Return avansne
+        Dim avr = Me.AVR(op, firma, ulaz) : If avr IsNot Nothing Then Return avr ' the accruals and deferrals' list, posting and release (AVR.vb)
         Dim predracun = PredracunFakture(op, firma, ulaz) : If predracun IsNot Nothing Then Return predracun ' an invoice's pro-forma link (PredracunFakture.vb)
         Dim izPredracuna = PredracunKase(op, firma, ulaz) : If izPredracuna IsNot Nothing Then Return izPredracuna ' a till's receipt from a pro-forma (PredracunKase.vb)
         ' The consolidated supplier order made from the customer orders and the supplier order's proposing wizards (Narudzbe.vb).
