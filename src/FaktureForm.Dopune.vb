@@ -319,6 +319,9 @@ Partial Public Class FaktureForm
             lbnObrJed.Text = ""
         End If
         lbnKupac.Text = NullToPrazno(GVZag.GetFocusedRowCellValue(colPARTNERNAZIV))
+        ' The account's and the driver's names, which ClearZaglavlje emptied: SnimiZaglavlje refuses a code without its name (177).
+        lbnKontoPar.Text = New classKonta(txtKontoPar.Text).NazivKonta
+        lbnVozac.Text = classPartneri.GetPartnerNaziv(txtVozac.Text)
 
         ' The tender list depends on the date and the customer, so it is filled before the stored
         ' contract is selected in it.
