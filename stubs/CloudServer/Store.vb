@@ -151,6 +151,7 @@ Partial Public Class Store
             Dim ss = SSDnevnik(op, firma, ulaz)
             If ss IsNot Nothing Then Return ss
         End If
+        Dim gk3 = Me.GK3(op, firma, ulaz) : If gk3 IsNot Nothing Then Return gk3 ' the VAT book's print with the electronic KUF/KIF's columns (GK3.vb)
         ' The posting of invoices into the ledger, the VAT books and the VAT return (Knjizenje.vb).
         Dim knjizeno = Knjizenje(op, firma, ulaz)
         If knjizeno IsNot Nothing Then Return knjizeno
