@@ -1,15 +1,18 @@
-' Stand-in cloud server: the electronic KUF/KIF (GKElektroKUFKIF) reads the VAT book's print (KUFKIF_Standard,
-' KnjigePDV.vb) with "%" for the book and the order type (all, as "%" of the book already is) and reads, beside F01-F11,
-' the columns it names of each row's ledger line (GKM_OPIS, GKM_PDVKNJIGA, GKM_DATNALOG, GKM_VN, GKM_NALOG, GKM_DUGUJE,
-' GKM_GRADID, GKM_GALRANIA2, GKM_OPOMENA2) and of its partner (G_GRADIME, P_ULICA, P_PIB_LK, P_JIB, P_USISTEMUPDV,
-' P_TIP, DRZAVA_ID: the country of the partner's city's canton, 1 the home country when not kept, as classMojaFirma's
-' DrzavaID), and TD (empty: the screen sets it). KIF's F10_PR-F13_PR are named nowhere and are not given.
+' Stand-in cloud server: the VAT books' prints (KnjigePDV.vb) as the electronic KUF/KIF and the KIF's columns read them.
+' The electronic KUF/KIF (GKElektroKUFKIF) reads the VAT book's print (KUFKIF_Standard) with "%" for the book and the
+' order type (all, as "%" of the book already is) and reads, beside F01-F11, the columns it names of each row's ledger
+' line (GKM_OPIS, GKM_PDVKNJIGA, GKM_DATNALOG, GKM_VN, GKM_NALOG, GKM_DUGUJE, GKM_GRADID, GKM_GALRANIA2, GKM_OPOMENA2)
+' and of its partner (G_GRADIME, P_ULICA, P_PIB_LK, P_JIB, P_USISTEMUPDV, P_TIP, DRZAVA_ID: the country of the
+' partner's city's canton, 1 the home country when not kept, as classMojaFirma's DrzavaID), and TD (empty: the screen
+' sets it). KIF's F10_PR-F13_PR are named nowhere and are not given. The KIF's (and the extended KIF's) F07 internal
+' invoices, F08 exports and F09 other exempt supplies (GKKUFKIFReport's headings) hold the invoice's amount (F06) when
+' its line's VAT book is that one: 1979 internal, 1977 export, 1992 exempt (the books RMUpitnaImportExcel names).
 Partial Public Class Store
 
-    ''' <summary>The VAT book's print with the electronic book's columns, or Nothing for any other operation.</summary>
+    ''' <summary>The VAT book's print with the electronic book's columns and the KIF's kinds, or Nothing for any other operation.</summary>
     Private Function GK3(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
-        If op.Name <> "KUFKIF_Standard" Then Return Nothing
-        Dim kif = Convert.ToString(ulaz("KUFKIF")) <> "KUF"
+        If op.Name <> "KUFKIF_Standard" AndAlso op.Name <> "KIF_Prosireni" Then Return Nothing
+        Dim kif = op.Name = "KIF_Prosireni" OrElse Convert.ToString(ulaz("KUFKIF")) <> "KUF"
         Dim vn = If(kif OrElse Convert.ToString(ulaz("VN")) = "%", "", Convert.ToString(ulaz("VN")))
         Dim knjiga = Convert.ToString(ulaz("Knjiga")), od = CDate(ulaz("OdDat")), doDat = CDate(ulaz("DoDat"))
         Dim kopija = New Dictionary(Of String, Object)(ulaz) : kopija("VN") = vn
@@ -38,6 +41,10 @@ Partial Public Class Store
             Dim kanton = If(grad Is Nothing, Nothing, Red(firma, "Kantoni", "KANTON_ID", Tekst(grad, "KANTON_ID")))
             n("DRZAVA_ID") = If(Tekst(kanton, "DRZAVA_ID") = "", 1, CInt(Tekst(kanton, "DRZAVA_ID")))
             n("TD") = ""
+            If kif Then
+                Dim b = CInt(n("GKM_PDVKNJIGA")), kolona = If(b = 1979, "F07", If(b = 1977, "F08", If(b = 1992, "F09", "")))
+                If kolona <> "" Then n(kolona) = n("F06")
+            End If
         Next
         Return odgovor
     End Function

@@ -30,11 +30,17 @@ Public Class JobsGK3Tests
         partneri.WriteXml(Path.Combine(folder, "Partneri.xml"), XmlWriteMode.IgnoreSchema)
         Dim ds As New DataSet("GKStavke")
         Dim t = ds.Tables.Add("tblGKMaster")
-        For Each k In {"GKM_ID", "GKM_VN", "GKM_NALOG", "GKM_DATNALOG", "GKM_KONTO", "GKM_PARTNER", "GKM_OPIS", "GKM_DOK", "GKM_DATDOK", "GKM_DUGUJE", "GKM_POTRAZUJE", "GKM_PDVKNJIGA", "GKM_PDVOSNOVICAULAZ", "GKM_PDVIZNOS", "GKM_GRADID"}
+        For Each k In {"GKM_ID", "GKM_VN", "GKM_NALOG", "GKM_DATNALOG", "GKM_KONTO", "GKM_PARTNER", "GKM_OPIS", "GKM_DOK", "GKM_DATDOK", "GKM_DUGUJE", "GKM_POTRAZUJE", "GKM_PDVKNJIGA", "GKM_PDVOSNOVICAULAZ", "GKM_PDVIZNOS", "GKM_GRADID", "GKM_PDVOSNOVICAIZLAZ"}
             t.Columns.Add(k)
         Next
         Dim d = Today.ToString("yyyy-MM-dd")
-        t.Rows.Add(1, "20", "2", d, "4320", "D2", "04 uvoz", "UV-7", d, 0, 117, 0, 100, 17, 0)
+        t.Rows.Add(1, "20", "2", d, "4320", "D2", "04 uvoz", "UV-7", d, 0, 117, 0, 100, 17, 0, 0)
+        ' K1's invoices posted on order 10-1, each in its VAT book: IF-1 the outgoing invoices' (1976), EX-1 the exports'
+        ' (1977), IN-1 the internal invoices' (1979), OS-1 the exempt supplies' (1992).
+        t.Rows.Add(2, "10", "1", d, "2110", "K1", "IF-1", "IF-1", d, 117, 0, 1976, 0, 17, 0, 100)
+        t.Rows.Add(3, "10", "1", d, "2110", "K1", "EX-1", "EX-1", d, 300, 0, 1977, 0, 0, 0, 300)
+        t.Rows.Add(4, "10", "1", d, "2110", "K1", "IN-1", "IN-1", d, 58.5, 0, 1979, 0, 8.5, 0, 50)
+        t.Rows.Add(5, "10", "1", d, "2110", "K1", "OS-1", "OS-1", d, 80, 0, 1992, 0, 0, 0, 80)
         ds.WriteXml(Path.Combine(folder, "GKStavke.xml"), XmlWriteMode.IgnoreSchema)
         Return folder
     End Function
@@ -70,6 +76,38 @@ Public Class JobsGK3Tests
                 e.Close()
                 Sacekaj(10)
             End Try
+        End Using
+    End Sub
+
+    ' The KIF's print (gkKIF: Print, then Print on its panel) of the export book (1977) shows only EX-1; the book of all
+    ' books, as the report reads it, gives each invoice's amount under the column of its kind: internal (F07), export
+    ' (F08), other exempt (F09), none for the outgoing invoices' book.
+    <Fact>
+    Public Sub KifPrintGivesExportInternalAndExemptInvoicesInTheirColumns()
+        JobsKnjizenjeTests.Sifre()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim k = JobsKnjizenjeTests.Pokreni(Of GKKUFKIFForm)(f, f.rpGK, f.gkKIF)
+            Try
+                Klik(k.btnPrintaj)
+                k.deOdDatuma.EditValue = New Date(Now.Year, 1, 1)
+                k.deDoDatuma.EditValue = New Date(Now.Year, 12, 31)
+                k.cboKnjigaPrint.EditValue = 1977
+                Dim izvoz = ""
+                JobsFU2Tests.UJeziku(Sub() izvoz = JobsBezMenija2Tests.TekstPregleda(Sub() Klik(k.btnPrintPrint)))
+                Assert.True(izvoz.Contains("EX-1") AndAlso Not izvoz.Contains("IF-1") AndAlso Not izvoz.Contains("IN-1"), izvoz)
+            Finally
+                k.Close()
+            End Try
+            JobsFU2Tests.UJeziku(Sub()
+                                     Using r As New GKKUFKIFReport("KIF", New Date(Now.Year, 1, 1), New Date(Now.Year, 12, 31), "%", "False", "", False, 0)
+                                         Dim redovi = r.RmIzvjestaji1.Tables("KUFKIF").Rows.Cast(Of DataRow)().ToDictionary(Function(x) CStr(x("F02")), Function(x) {"F06", "F07", "F08", "F09"}.Select(Function(c) CDec(x(c))).ToArray())
+                                         Assert.Equal({117D, 0D, 0D, 0D}, redovi("IF-1"))
+                                         Assert.Equal({300D, 0D, 300D, 0D}, redovi("EX-1"))
+                                         Assert.Equal({58.5D, 58.5D, 0D, 0D}, redovi("IN-1"))
+                                         Assert.Equal({80D, 0D, 0D, 80D}, redovi("OS-1"))
+                                     End Using
+                                 End Sub)
         End Using
     End Sub
 
