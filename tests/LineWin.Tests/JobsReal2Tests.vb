@@ -1,0 +1,119 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports LineWin
+
+' The real estate's turnover and yearly charges (realIPPromet, realIPGodisnji): started as JobsServisTests starts the REAL
+' page (its seed, main window, property), the ribbon click of MainForm opens the screen, and the stand-in cloud server
+' (stubs/CloudServer: Servis.vb, Real2.vb) keeps and computes the answers.
+Public Class JobsReal2Tests
+    Implements IDisposable
+
+    Private ReadOnly server As CloudServer.Server
+
+    Public Sub New()
+        gMyDocFolder = Dokumenti.Value & "\"
+        Prijavi()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, Seed(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+    End Sub
+
+    ''' <summary>JobsServisTests' seed with two services (articles of kind 347) for the yearly charges.</summary>
+    Private Shared Function Seed() As String
+        Dim folder = JobsServisTests.Podaci()
+        File.WriteAllText(Path.Combine(folder, "Artikli.xml"), "<Artikli><tblArtikli><ART_SIFRA>S1</ART_SIFRA><ART_NAZIV>Odrzavanje</ART_NAZIV><ART_JM>kom</ART_JM><ART_GRUPA>1</ART_GRUPA><ART_TARIFA>E</ART_TARIFA><ART_VRSTA>347</ART_VRSTA><ART_AKTIVNO>true</ART_AKTIVNO></tblArtikli>" &
+                          "<tblArtikli><ART_SIFRA>S2</ART_SIFRA><ART_NAZIV>Parking</ART_NAZIV><ART_JM>kom</ART_JM><ART_GRUPA>1</ART_GRUPA><ART_TARIFA>E</ART_TARIFA><ART_VRSTA>347</ART_VRSTA><ART_AKTIVNO>true</ART_AKTIVNO></tblArtikli></Artikli>")
+        Return folder
+    End Function
+
+    Private Shared ReadOnly Dokumenti As New Lazy(Of String)(Function()
+                                                                 Dim d = Path.Combine(Path.GetTempPath(), "JobsReal2Docs")
+                                                                 If Directory.Exists(d) Then Directory.Delete(d, True)
+                                                                 Return d
+                                                             End Function)
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        JobsHotelTests.SacekajUcitavanja()
+        server.Stop()
+        GL_ROBNO = 0 : GL_PRO = 0 : GL_REAL = 0 : GL_BUILD = 0 : GL_SERVISI = 0 : GL_HOTEL = 0
+    End Sub
+
+    ''' <summary>A property with the premises 101, 201 and 301 and the lease contract U-1 (tenant K1) that holds 101 and 201, all through their screens.</summary>
+    Private Shared Sub Najam(ByVal f As MainForm)
+        JobsServisTests.RealObjekat(f, "1", "Poslovni centar")
+        Dim p = Otvori(Of PoslovniProstoriForm)(f, f.rpREAL, f.realPoslovni)
+        For Each broj In {"101", "201", "301"}
+            Klik(p.btnNovi)
+            p.txtBroj.Text = broj
+            p.txtNaziv.Text = "Ured " & broj
+            p.cePovrsina.EditValue = 40D
+            p.cboObrJed.EditValue = "1"
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(p.btnPrintaj)))
+        Next
+        p.Close()
+        For Each par In {Tuple.Create(f.realVrsteDjelatnosti, "Trgovina"), Tuple.Create(f.realVrsteIzvedbe, "Kljuc u ruke")}
+            Dim v = Otvori(Of VrstaDjelatnostiForm)(f, f.rpREAL, par.Item1)
+            Klik(v.btnNovi)
+            CType(v.GCUredi.DataSource, DataTable).Rows(0)(1) = par.Item2
+            Klik(v.btnSnimi)
+            v.Close()
+        Next
+        Dim u = Otvori(Of RealUgovoriForm)(f, f.rpREAL, f.realUgovori)
+        Klik(u.btnNovi)
+        u.txtBroj.Text = "U-1"
+        u.deDatum.EditValue = Today
+        u.deDatumPocetka.EditValue = Today
+        u.txtPartner.Text = "K1"
+        u.cboVrstaDjelatnosti.EditValue = CType(u.cboVrstaDjelatnosti.Properties.DataSource, DataTable).Rows(0)("VD_ID")
+        u.cboVrstaFakturisanja.EditValue = 0S
+        u.cboStatus.EditValue = 1S
+        Assert.Equal(0, ZatvoriPoruke(Sub() Klik(u.btnPrintaj)))
+        Assert.Equal(0, ZatvoriPoruke(Sub() Klik(u.btnIzmjeni)))
+        u.xTC.SelectedTabPage = u.xTPProstori
+        For Each broj In {"101", "201"}
+            Klik(u.btnNoviPos)
+            u.cboPoslovni.EditValue = CType(u.cboPoslovni.Properties.DataSource, DataTable).Rows.Cast(Of DataRow)().Single(Function(r) CStr(r("PP_BROJ")) = broj)("PP_ID")
+            u.ceFakturnaPovrsina.EditValue = 40D
+            u.cboVrstaIzvedbe.EditValue = CType(u.cboVrstaIzvedbe.Properties.DataSource, DataTable).Rows(0)(0)
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(u.btnNoviPos)))
+        Next
+        u.Close()
+    End Sub
+
+    ' The turnover (realIPPromet) and yearly charges (realIPGodisnji) of the property: a new month of turnover makes a row for
+    ' each leased premises (101, 201 of U-1; not 301) with the contract and tenant; 101's turnover and percent saved are
+    ' read back; a yearly charge without its service is not made, with the service S1 in the amount kind a row each.
+    <Fact>
+    Public Sub RealTurnoverAndYearlyChargesMakeARowForEachLeasedPremises()
+        Using f = JobsServisTests.Glavna()
+            Najam(f)
+            Dim ip = Otvori(Of IndividualnaPotrosnjaForm)(f, f.rpREAL, f.realIPPromet)
+            Klik(ip.btnNovi)
+            ip.seMjesec.EditValue = 11
+            ip.seGodina.EditValue = Today.Year
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(ip.btnNewSave)))
+            Dim redovi = JobsHotelTests.Redovi(ip.GVStavke)
+            Assert.Equal({"101 U-1 K1 11", "201 U-1 K1 11"}, redovi.Select(Function(r) String.Join(" ", r("PP_BROJ"), r("UG_BROJUGOVORA"), r("IP_PARTNER"), r("IP_MJESEC"))).OrderBy(Function(x) x))
+            ip.GVStavke.FocusedRowHandle = redovi.FindIndex(Function(r) CStr(r("PP_BROJ")) = "101")
+            Klik(ip.btnIzmjeni)
+            ip.ceStanje.EditValue = 12000D
+            ip.ceStanje2.EditValue = 5D
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(ip.btnPrintaj)))
+            ip.Close()
+            ip = Otvori(Of IndividualnaPotrosnjaForm)(f, f.rpREAL, f.realIPPromet)
+            Dim r101 = JobsHotelTests.Redovi(ip.GVStavke).Single(Function(r) CStr(r("PP_BROJ")) = "101")
+            Assert.Equal({12000D, 5D}, {CDec(r101("IP_STANJE")), CDec(r101("IP_STANJE2"))})
+            ip.Close()
+            ip = Otvori(Of IndividualnaPotrosnjaForm)(f, f.rpREAL, f.realIPGodisnji)
+            Klik(ip.btnNovi)
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(ip.btnNewSave)))
+            Assert.True(ip.GPNew.Visible)
+            ip.cboUsluga.EditValue = "S1"
+            ip.cboVrstaUsluge.EditValue = 1S
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(ip.btnNewSave)))
+            Assert.False(ip.GPNew.Visible)
+            Assert.Equal({"101 S1 KM", "201 S1 KM"}, JobsHotelTests.Redovi(ip.GVStavke).Select(Function(r) String.Join(" ", r("PP_BROJ"), r("IP_UREDJAJ"), r("IP_STANJE2"))).OrderBy(Function(x) x))
+            ip.Close()
+        End Using
+    End Sub
+
+End Class
