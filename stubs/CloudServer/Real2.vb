@@ -1,11 +1,13 @@
-' Stand-in cloud server: the real estate's turnover and yearly charges (CloudReal IndividualnaPotrosnja_*, kinds 7 and 8).
+' Stand-in cloud server: the real estate's turnover and yearly charges (CloudReal IndividualnaPotrosnja_*, kinds 7 and 8), a contract's alerts and Eurostat amounts.
 ' A new period of turnover (IndividualnaPotrosnja_Novi, kind 7) or of yearly charges (kind 8) keeps, in the individual
 ' consumption's family (IndividualnaPotrosnja, as Servis.vb keeps the meters' readings), one row for each premises of the
 ' object that a lease contract holds (Ugovori_Poslovni), as the contract's lists of them (RealUgovoriForm GVPrihodi,
 ' GVGodisnji) show them by premises (PP_BROJ): the month and year sent, the contract's number and tenant; a yearly charge
 ' also the service sent (IP_UREDJAJ, "uredjaj usluga") and its kind (IP_STANJE2: 0 %, 1 amount; the list gives it as
 ' text, which the screen turns into "%" or the currency). The amounts stay 0 for the person to enter. The list, save and
-' delete are Servis.vb's.
+' delete are Servis.vb's. A lease contract's alerts and Eurostat amounts in its edit (PopulateGrid_Alerti,
+' Ugovori_PopulateGrid_Eurostat): those its edit kept (Ugovori_Snimi_Alerti, family Ugovori_Alerti, which the read's own
+' family name missed; Ugovori_Snimi_EuroStat) under the contract's id (AL_UG_ID, UGE_UG_ID).
 Partial Public Class Store
 
     ''' <summary>The answer of an operation this file computes (see above), or Nothing for any other operation.</summary>
@@ -59,6 +61,22 @@ Partial Public Class Store
                 t.DataSet.Tables.Remove(t)
                 CType(odgovor(""), DataSet).Tables.Add(tekst)
                 Return odgovor
+            End SyncLock
+        End If
+        If op.Name = "PopulateGrid_Alerti" OrElse op.Name = "Ugovori_PopulateGrid_Eurostat" Then
+            ' A contract's alerts and Eurostat amounts in its edit: those its edit saved (Ugovori_Snimi_Alerti, Ugovori_Snimi_EuroStat)
+            ' with the contract's id (AL_UG_ID, UGE_UG_ID).
+            SyncLock _lock
+                Dim spremljeno = Kept(firma, If(op.Name = "PopulateGrid_Alerti", "Ugovori_Alerti", "Ugovori_EuroStat"), False)
+                If spremljeno Is Nothing OrElse spremljeno.Tables.Count = 0 Then Return Nothing
+                Dim t = spremljeno.Tables(0)
+                Dim svoji = t.Clone()
+                For Each r In t.Rows.Cast(Of DataRow)().Where(Function(x) polje(t, x, If(op.Name = "PopulateGrid_Alerti", "AL_UG_ID", "UGE_UG_ID")) = s(ulaz("UgovorID")))
+                    svoji.ImportRow(r)
+                Next
+                Dim pogled As New DataSet("DS")
+                pogled.Tables.Add(svoji)
+                Return Procitano(op, ulaz, pogled)
             End SyncLock
         End If
         Return Nothing

@@ -116,4 +116,51 @@ Public Class JobsReal2Tests
         End Using
     End Sub
 
+    ' A lease contract's edit (realUgovori, Izmjeni): two alerts (one without its text is refused: the warning) and two
+    ' Eurostat amounts saved in U-1's lists come back when U-1 is opened again, and none of them under U-2.
+    <Fact>
+    Public Sub RealContractEditKeepsItsAlertsAndEurostatAmounts()
+        Using f = JobsServisTests.Glavna()
+            Najam(f)
+            Dim u = Otvori(Of RealUgovoriForm)(f, f.rpREAL, f.realUgovori)
+            Klik(u.btnNovi)
+            u.txtBroj.Text = "U-2"
+            u.deDatum.EditValue = Today
+            u.deDatumPocetka.EditValue = Today
+            u.txtPartner.Text = "K2"
+            u.cboVrstaDjelatnosti.EditValue = CType(u.cboVrstaDjelatnosti.Properties.DataSource, DataTable).Rows(0)("VD_ID")
+            u.cboVrstaFakturisanja.EditValue = 0S
+            u.cboStatus.EditValue = 1S
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(u.btnPrintaj)))
+            Dim ugovor = Sub(broj As String)
+                             u.GView.FocusedRowHandle = JobsHotelTests.Redovi(u.GView).FindIndex(Function(r) CStr(r("UG_BROJUGOVORA")) = broj)
+                             Assert.Equal(0, ZatvoriPoruke(Sub() Klik(u.btnIzmjeni)))
+                         End Sub
+            ugovor("U-1")
+            u.xTC.SelectedTabPage = u.xTPAlerti
+            For Each tekst In {"", "Istek garancije", "Obnova ugovora"}
+                Klik(u.cmdNoviAlert)
+                u.deAlertiDatum.EditValue = Today.AddDays(30)
+                u.txtAlertTekst.Text = tekst
+                Assert.Equal(If(tekst = "", 1, 0), ZatvoriPoruke(Sub() Klik(u.cmdNoviAlert)))
+                If tekst = "" Then Klik(u.cmdIzmjeniAlert)
+            Next
+            u.xTC.SelectedTabPage = u.xTPEurostat
+            For Each iznos In {2.5D, 3.1D}
+                Klik(u.cmdNoviEurostat)
+                u.ceEurostatIznos.EditValue = iznos
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(u.cmdNoviEurostat)))
+            Next
+            u.Close()
+            u = Otvori(Of RealUgovoriForm)(f, f.rpREAL, f.realUgovori)
+            ugovor("U-1")
+            Assert.Equal({"Istek garancije", "Obnova ugovora"}, JobsHotelTests.Redovi(u.GVAlerti).Select(Function(r) CStr(r("AL_TEKST"))).OrderBy(Function(x) x))
+            Assert.Equal({2.5D, 3.1D}, JobsHotelTests.Redovi(u.GVEurostat).Select(Function(r) CDec(r("UGE_IZNOS"))).OrderBy(Function(x) x))
+            Klik(u.btnIzlaz)
+            ugovor("U-2")
+            Assert.Equal({0, 0}, {u.GVAlerti.RowCount, u.GVEurostat.RowCount})
+            u.Close()
+        End Using
+    End Sub
+
 End Class
