@@ -1,4 +1,4 @@
-' Stand-in cloud server: the real estate's turnover and yearly charges (CloudReal IndividualnaPotrosnja_*, kinds 7 and 8), a contract's alerts and Eurostat amounts.
+' Stand-in cloud server: the real estate's turnover and yearly charges (CloudReal IndividualnaPotrosnja_*, kinds 7 and 8), a contract's alerts, Eurostat amounts and documents.
 ' A new period of turnover (IndividualnaPotrosnja_Novi, kind 7) or of yearly charges (kind 8) keeps, in the individual
 ' consumption's family (IndividualnaPotrosnja, as Servis.vb keeps the meters' readings), one row for each premises of the
 ' object that a lease contract holds (Ugovori_Poslovni), as the contract's lists of them (RealUgovoriForm GVPrihodi,
@@ -7,7 +7,8 @@
 ' text, which the screen turns into "%" or the currency). The amounts stay 0 for the person to enter. The list, save and
 ' delete are Servis.vb's. A lease contract's alerts and Eurostat amounts in its edit (PopulateGrid_Alerti,
 ' Ugovori_PopulateGrid_Eurostat): those its edit kept (Ugovori_Snimi_Alerti, family Ugovori_Alerti, which the read's own
-' family name missed; Ugovori_Snimi_EuroStat) under the contract's id (AL_UG_ID, UGE_UG_ID).
+' family name missed; Ugovori_Snimi_EuroStat) under the contract's id (AL_UG_ID, UGE_UG_ID); its documents
+' (PopulateGridDokumenti): those the document manager keeps in the contracts' folder under its id.
 Partial Public Class Store
 
     ''' <summary>The answer of an operation this file computes (see above), or Nothing for any other operation.</summary>
@@ -76,6 +77,23 @@ Partial Public Class Store
                 Next
                 Dim pogled As New DataSet("DS")
                 pogled.Tables.Add(svoji)
+                Return Procitano(op, ulaz, pogled)
+            End SyncLock
+        End If
+        If op.Name = "PopulateGridDokumenti" Then
+            ' A contract's documents: those the document manager keeps (Alati.vb, family Dokumenti) in the contracts' folder
+            ' under the contract's id (classDocumentManager.Browse names them "<id><extension>"), with their folder (Direktorij).
+            SyncLock _lock
+                Dim dok = prva("Dokumenti")
+                Dim t As New DataTable("Dokumenti")
+                For Each c In {"ID", "Naziv", "Ekstenzija", "Opis", "Velicina", "Direktorij", "Datum"}
+                    t.Columns.Add(c)
+                Next
+                For Each r In dok.Rows.Cast(Of DataRow)().Where(Function(x) polje(dok, x, "Folder") = "Ugovori" AndAlso polje(dok, x, "Naziv") = s(ulaz("UgovorID")))
+                    t.Rows.Add(r("ID"), r("Naziv"), r("Ekstenzija"), r("Opis"), r("Velicina"), r("Folder"))
+                Next
+                Dim pogled As New DataSet("DS")
+                pogled.Tables.Add(t)
                 Return Procitano(op, ulaz, pogled)
             End SyncLock
         End If

@@ -198,7 +198,7 @@ Partial Public Class Store
         Dim ostalo2 = Me.Ostalo2(op, firma, ulaz) : If ostalo2 IsNot Nothing Then Return ostalo2 ' a hotel safe deposit's print (Ostalo2.vb)
         ' The contracts for work's print data (BezMenija2.vb).
         Dim ugovoriOD = IspisUgovoraOD(op, firma, ulaz) : If ugovoriOD IsNot Nothing Then Return ugovoriOD
-        Dim real2 = Me.Real2(op, firma, ulaz) : If real2 IsNot Nothing Then Return real2 ' the real estate's turnover and yearly charges, a contract's alerts and Eurostat amounts (Real2.vb)
+        Dim real2 = Me.Real2(op, firma, ulaz) : If real2 IsNot Nothing Then Return real2 ' the real estate's turnover and yearly charges, a contract's alerts, Eurostat amounts and documents (Real2.vb)
         ' The service's vehicles and work orders, the norms' look-ups, the lease contracts and their Eurostat entries (Servis.vb).
         Dim servisni = Servis(op, firma, ulaz)
         If servisni IsNot Nothing Then Return servisni

@@ -116,6 +116,49 @@ Public Class JobsReal2Tests
         End Using
     End Sub
 
+    ' A lease contract's documents (realUgovori, Izmjeni, its Dokumenti page's new document): two files given to U-1 (its name and
+    ' the file's extension) and one of a type the program refuses (.exe: the warning); U-1 lists the two, U-2 none.
+    <Fact>
+    Public Sub RealContractDocumentsListTheFilesGivenToTheContract()
+        Dim folder = Path.Combine(Path.GetTempPath(), "JobsReal2Dok_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        File.WriteAllText(Path.Combine(folder, "ugovor.txt"), "Ugovor o zakupu")
+        File.WriteAllText(Path.Combine(folder, "aneks.pdf"), "%PDF-1.4")
+        File.WriteAllText(Path.Combine(folder, "alat.exe"), "MZ")
+        Using f = JobsServisTests.Glavna()
+            Najam(f)
+            Dim u = Otvori(Of RealUgovoriForm)(f, f.rpREAL, f.realUgovori)
+            DrugiUgovor(u)
+            u.GView.FocusedRowHandle = JobsHotelTests.Redovi(u.GView).FindIndex(Function(r) CStr(r("UG_BROJUGOVORA")) = "U-1")
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(u.btnIzmjeni)))
+            u.xTC.SelectedTabPage = u.xTPDokumenti
+            For Each ime In {"ugovor.txt", "alat.exe", "aneks.pdf"}
+                Assert.Equal(If(ime.EndsWith(".exe"), 1, 0), JobsAlatiTests.IzaberiDatoteku(Path.Combine(folder, ime), Sub() Klik(u.cmdNoviDok)).Count)
+            Next
+            Dim id = CStr(JobsHotelTests.Redovi(u.GView).Single(Function(r) CStr(r("UG_BROJUGOVORA")) = "U-1")("UG_ID"))
+            Assert.Equal({id & ".pdf", id & ".txt"}, JobsHotelTests.Redovi(u.GVDokumenti).Select(Function(r) CStr(r("Naziv"))).OrderBy(Function(x) x))
+            u.Close()
+            u = Otvori(Of RealUgovoriForm)(f, f.rpREAL, f.realUgovori)
+            u.GView.FocusedRowHandle = JobsHotelTests.Redovi(u.GView).FindIndex(Function(r) CStr(r("UG_BROJUGOVORA")) = "U-2")
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(u.btnIzmjeni)))
+            Assert.Equal(0, u.GVDokumenti.RowCount)
+            u.Close()
+        End Using
+    End Sub
+
+    ''' <summary>A second lease contract, U-2 of the tenant K2, of the property, saved through its screen.</summary>
+    Private Shared Sub DrugiUgovor(ByVal u As RealUgovoriForm)
+        Klik(u.btnNovi)
+        u.txtBroj.Text = "U-2"
+        u.deDatum.EditValue = Today
+        u.deDatumPocetka.EditValue = Today
+        u.txtPartner.Text = "K2"
+        u.cboVrstaDjelatnosti.EditValue = CType(u.cboVrstaDjelatnosti.Properties.DataSource, DataTable).Rows(0)("VD_ID")
+        u.cboVrstaFakturisanja.EditValue = 0S
+        u.cboStatus.EditValue = 1S
+        Assert.Equal(0, ZatvoriPoruke(Sub() Klik(u.btnPrintaj)))
+    End Sub
+
     ' A lease contract's edit (realUgovori, Izmjeni): two alerts (one without its text is refused: the warning) and two
     ' Eurostat amounts saved in U-1's lists come back when U-1 is opened again, and none of them under U-2.
     <Fact>
@@ -123,15 +166,7 @@ Public Class JobsReal2Tests
         Using f = JobsServisTests.Glavna()
             Najam(f)
             Dim u = Otvori(Of RealUgovoriForm)(f, f.rpREAL, f.realUgovori)
-            Klik(u.btnNovi)
-            u.txtBroj.Text = "U-2"
-            u.deDatum.EditValue = Today
-            u.deDatumPocetka.EditValue = Today
-            u.txtPartner.Text = "K2"
-            u.cboVrstaDjelatnosti.EditValue = CType(u.cboVrstaDjelatnosti.Properties.DataSource, DataTable).Rows(0)("VD_ID")
-            u.cboVrstaFakturisanja.EditValue = 0S
-            u.cboStatus.EditValue = 1S
-            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(u.btnPrintaj)))
+            DrugiUgovor(u)
             Dim ugovor = Sub(broj As String)
                              u.GView.FocusedRowHandle = JobsHotelTests.Redovi(u.GView).FindIndex(Function(r) CStr(r("UG_BROJUGOVORA")) = broj)
                              Assert.Equal(0, ZatvoriPoruke(Sub() Klik(u.btnIzmjeni)))
