@@ -2,8 +2,9 @@ Imports System.IO
 Imports System.Windows.Forms
 Imports LineWin
 
-' The real estate's turnover and yearly charges (realIPPromet, realIPGodisnji): started as JobsServisTests starts the REAL
-' page (its seed, main window, property), the ribbon click of MainForm opens the screen, and the stand-in cloud server
+' The real estate's turnover and yearly charges (realIPPromet, realIPGodisnji) and a lease contract's alerts, Eurostat
+' amounts and documents in its edit (realUgovori): started as JobsServisTests starts the REAL page (its seed, main window,
+' property), the ribbon click of MainForm opens the screen, and the stand-in cloud server
 ' (stubs/CloudServer: Servis.vb, Real2.vb) keeps and computes the answers.
 Public Class JobsReal2Tests
     Implements IDisposable
