@@ -3,6 +3,8 @@
 # Arguments go to the server, e.g. ./start.sh --seed FOLDER
 set -euo pipefail
 cd "$(dirname "$0")"
+# The program builds day-first dates ("31/12/" & year) and reads them with the current culture: a day-first culture (Mono reads LC_ALL, then LANG).
+export LANG=en_GB.UTF-8 LC_ALL=en_GB.UTF-8
 dotnet build src/LineWin.vbproj -nologo -v q -clp:NoSummary
 dotnet build stubs/CloudServer/CloudServer.vbproj -nologo -v q -clp:NoSummary
 mono stubs/CloudServer/bin/Debug/CloudServer.exe "$@" &

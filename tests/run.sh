@@ -6,6 +6,7 @@
 set -euo pipefail
 cd "$(dirname "$0")/.."
 export MONO_IOMAP=all
+export LANG=en_GB.UTF-8 LC_ALL=en_GB.UTF-8  # the program builds day-first dates ("31/12/" & year) and reads them with the current culture
 dotnet build tests/LineWin.Tests/LineWin.Tests.vbproj -nologo -v q -clp:NoSummary
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 dll=tests/LineWin.Tests/bin/Debug/LineWin.Tests.dll

@@ -13,6 +13,8 @@ Partial Public Class Store
         Dim s = Function(v As Object) Convert.ToString(v)
         Dim dan = Function(v As Object) As Date?
                       Dim d As Date
+                      ' A kept Date as it is (its text is the current culture's, day first under en-GB, which the invariant read swaps).
+                      If TypeOf v Is Date Then Return CDate(v).Date
                       If v IsNot Nothing AndAlso Not IsDBNull(v) AndAlso Date.TryParse(s(v), Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, d) Then Return d.Date
                       If v IsNot Nothing AndAlso Not IsDBNull(v) AndAlso Date.TryParse(s(v), d) Then Return d.Date
                       Return Nothing
