@@ -102,7 +102,7 @@ Public Class JobsHotel4Tests
             Dim u = Otvori(Of RealUpitnaForm)(f, f.rpREAL, f.btnRealIzvjestaji_Rekapitulacija)
             Assert.Equal({"Poslovni centar", "Stambena zgrada"}, JobsHotelTests.Redovi(u.GView).Select(Function(r) CStr(r("OB_NAZIV"))).OrderBy(Function(x) x))
             Assert.Equal({New Date(Today.Year, 1, 1), Today}, {CDate(u.deOdDatuma.EditValue), CDate(u.deDodatuma.EditValue)})
-            ' (The periods whose dates the code writes day first, "31/12/...", need a culture that reads the day first.)
+            ' Preset E (1/1/2009 to today); JobsDatumiTests.RealRekapitulacijaPresetsSetTheirPeriods picks each of A to H.
             u.cboPeriodi.SelectedIndex = 4
             Assert.Equal({New Date(2009, 1, 1), Today}, {CDate(u.deOdDatuma.EditValue), CDate(u.deDodatuma.EditValue)})
             u.GView.FocusedRowHandle = 1

@@ -218,7 +218,7 @@ Public Class JobsIzvjestaji2Tests
         Using f As New MainForm
             Dim h = f.Handle
             Dim a = Otvori(Of RMArtikalInfoForm)(f, f.rpVP, f.btnVPArtikalInfo)
-            ' The period as a person picks it (the screen's own default, "31/12/yyyy", reads only in a day-first culture).
+            ' The period as a person picks it: this year, as the screen's own default (1 January to "31/12/yyyy") would give.
             a.deOdDatuma.EditValue = New Date(Today.Year, 1, 1)
             a.deDodatuma.EditValue = New Date(Today.Year, 12, 31)
             GetType(Form).GetMethod("OnLoad", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(a, New Object() {EventArgs.Empty})
