@@ -5,7 +5,8 @@
 ' credit and balance, the depreciation (by months or days) and write-off journals, the posting of an order (its lines
 ' marked posted and, with the ledger, written to family GKStavke), the deletes of lines and orders, the
 ' posted orders of a year, the recapitulation of a period, the assets' tiles (list and print), the inventories
-' (headers, the items made for a header, an item's save, the posting into a write-off order), the opening state of a
+' (headers, the items made for a header, an item's save, the posting into a write-off order, a header's items exported to
+' a sheet, the assets counted on an auxiliary document checked), the opening state of a
 ' year, the lists on a day, the cards and the lending; and the volunteers' items, made from their header and the workers.
 Partial Public Class Store
 
@@ -13,7 +14,8 @@ Partial Public Class Store
         "PopulateCBOGodinaSSInventura", "PopulateGRIDZagSSInventura", "PopulateGRIDStaSSInventura", "SS_INV_DajMiSljedeciBrojDokumenta", "SS_INV_DaLiInventuraSaOvimBrojemVecPostoji",
         "SS_INV_SaveZag", "SS_INV_KreirajSveStavkeZaInventuru", "SS_INV_DeleteZag", "SS_INV_DeleteSta",
         "GK_SS_PocStanje_Byte", "Stalna_Izvjestaj5Polja", "KarticeIzvjestajBrziByte", "SS_INV_SaveSta", "SS_INV_Knjizi",
-        "SS_StorniranjeNaloga", "SS_Posto_PopulateGRID", "SSMaster_ImportExcel_Novi", "SS_INV_XLSImport"}
+        "SS_StorniranjeNaloga", "SS_Posto_PopulateGRID", "SSMaster_ImportExcel_Novi", "SS_INV_XLSImport", "SS_INV_XLSExport",
+        "PopulateGRIDSSInventuraIzPomDok", "SSInventuraIzPomDok"}
 
     Private Shared Function SSIznos(r As DataRow, kolona As String) As Decimal
         Return If(r.Table.Columns.Contains(kolona) AndAlso Not IsDBNull(r(kolona)), CDec(r(kolona)), 0D)
@@ -74,7 +76,7 @@ Partial Public Class Store
                     Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
                 Case "PopulateCBOGodinaSSInventura", "PopulateGRIDZagSSInventura", "PopulateGRIDStaSSInventura", "SS_INV_DajMiSljedeciBrojDokumenta",
                      "SS_INV_DaLiInventuraSaOvimBrojemVecPostoji", "SS_INV_SaveZag", "SS_INV_KreirajSveStavkeZaInventuru", "SS_INV_DeleteZag", "SS_INV_DeleteSta",
-                     "SS_INV_SaveSta", "SS_INV_Knjizi", "SS_INV_XLSImport"
+                     "SS_INV_SaveSta", "SS_INV_Knjizi", "SS_INV_XLSImport", "SS_INV_XLSExport", "PopulateGRIDSSInventuraIzPomDok", "SSInventuraIzPomDok"
                     Return Inventura(op, firma, ulaz, sredstva, linije)
                 Case "StalnaRekapitulacija"
                     ' Each asset's posted lines by document date (isDatNalog 1: by order date): before the period (POC), in it
@@ -464,6 +466,40 @@ Partial Public Class Store
                     If r Is Nothing Then r = sta.Rows.Add(sta.Rows.Cast(Of DataRow)().Select(Function(x) CInt(x("IS_ID"))).DefaultIfEmpty(0).Max() + 1, zagId, sifra)
                     r("IS_STATUS") = CShort(Val(Convert.ToString(u("IS_STATUS")))) : r("IS_NAPOMENA") = Convert.ToString(u("IS_NAPOMENA"))
                     r("IS_OBRJED") = Convert.ToString(u("IS_OBRJED")) : r("IS_RASHOD") = CShort(Val(Convert.ToString(u("IS_RASHOD"))))
+                Next
+                Return New Dictionary(Of String, Object) From {{"", ""}}
+            Case "SS_INV_XLSExport"
+                ' A header's items as a sheet in the columns its import reads back (RMUpitnaImportExcel's help for
+                ' SSInventura) with the asset's name; ObrJed_PraznoSve empty: all, else that cost centre's. An unknown header: why not.
+                Dim zagId = CInt(Val(Convert.ToString(ulaz("ZagID")))), oj = Convert.ToString(ulaz("ObrJed_PraznoSve"))
+                If Not zag.Rows.Cast(Of DataRow)().Any(Function(x) CInt(x("IZ_ID")) = zagId) Then Return New Dictionary(Of String, Object) From {{"", New DataSet("DS")}, {"sMessage", "ERROR: no inventory " & Convert.ToString(ulaz("ZagID"))}}
+                Dim t As New DataTable("DT")
+                For Each k In {"IS_SIFRA", "SS_NAZIV", "IS_STATUS", "IS_NAPOMENA", "IS_OBRJED", "IS_RASHOD"}
+                    t.Columns.Add(k)
+                Next
+                For Each r In sta.Rows.Cast(Of DataRow)().Where(Function(x) CInt(x("IZ_ID")) = zagId AndAlso (oj = "" OrElse Convert.ToString(x("IS_OBRJED")) = oj))
+                    Dim s = sredstva.FirstOrDefault(Function(x) Convert.ToString(x("SS_SIFRA")) = Convert.ToString(r("IS_SIFRA")))
+                    t.Rows.Add(r("IS_SIFRA"), If(s Is Nothing, DBNull.Value, s("SS_NAZIV")), r("IS_STATUS"), r("IS_NAPOMENA"), r("IS_OBRJED"), r("IS_RASHOD"))
+                Next
+                Dim d As New DataSet("DS")
+                d.Tables.Add(t)
+                Return New Dictionary(Of String, Object) From {{"", d}, {"sMessage", ""}}
+            Case "PopulateGRIDSSInventuraIzPomDok"
+                ' The kept auxiliary documents' headers (PomocniDokumenti.vb's tblPomZag) to choose from.
+                Dim pom = Kept(firma, "PomDok", False)
+                Return odgovor(If(pom Is Nothing OrElse pom.Tables("tblPomZag") Is Nothing, New DataTable("tblPomZag"), pom.Tables("tblPomZag").Copy()))
+            Case "SSInventuraIzPomDok"
+                ' The assets counted on an auxiliary document (its lines' codes, tblPomSta) are found: their items of the
+                ' inventory ZagID_INV become checked (status 1), added if the header lacks one. Gives "" or why not (a code the
+                ' asset list does not know: nothing is taken).
+                Dim pom = Kept(firma, "PomDok", False), zagId = CInt(ulaz("ZagID_INV"))
+                Dim sifre = If(pom Is Nothing OrElse pom.Tables("tblPomSta") Is Nothing, New List(Of String), pom.Tables("tblPomSta").Rows.Cast(Of DataRow)().Where(Function(x) CInt(Val(Convert.ToString(x("PZ_ID")))) = CInt(ulaz("ZagID_POM"))).Select(Function(x) Convert.ToString(x("PS_SIFRA")).Trim()).Distinct().ToList())
+                Dim nepoznata = sifre.FirstOrDefault(Function(x) Not sredstva.Any(Function(a) Convert.ToString(a("SS_SIFRA")) = x))
+                If nepoznata IsNot Nothing Then Return New Dictionary(Of String, Object) From {{"", "ERROR: no asset " & nepoznata}}
+                For Each sifra In sifre
+                    Dim r = sta.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) CInt(x("IZ_ID")) = zagId AndAlso Convert.ToString(x("IS_SIFRA")) = sifra)
+                    If r Is Nothing Then r = sta.Rows.Add(sta.Rows.Cast(Of DataRow)().Select(Function(x) CInt(x("IS_ID"))).DefaultIfEmpty(0).Max() + 1, zagId, sifra, 0S, "", Convert.ToString(sredstva.First(Function(a) Convert.ToString(a("SS_SIFRA")) = sifra)("SS_OBRJED")), 0S)
+                    r("IS_STATUS") = 1S
                 Next
                 Return New Dictionary(Of String, Object) From {{"", ""}}
             Case "SS_INV_DeleteZag"
