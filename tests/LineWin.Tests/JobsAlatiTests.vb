@@ -409,18 +409,33 @@ Public Class JobsAlatiTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Waits, as a person waits for the invoice screen to show what it loads before the next step, until the screen's own
+    ''' background threads (the years, the headers, the focused invoice's lines, a line article's stock and last purchase,
+    ''' the saves) have come back: a step taken before that races them (a new line before the lines' table is there, the
+    ''' years' answer while the header is entered, the screen closed under a late answer).
+    ''' </summary>
+    Friend Shared Function SacekajFakturu(ByVal fak As FaktureForm) As Boolean
+        Dim niti = GetType(FaktureForm).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(p) p.FieldType Is GetType(Threading.Thread)).ToList()
+        Return SacekajDok(Function() niti.All(Function(p)
+                                                  Dim t = CType(p.GetValue(fak), Threading.Thread)
+                                                  Return t Is Nothing OrElse Not t.IsAlive
+                                              End Function))
+    End Function
+
     ''' <summary>A wholesale invoice of K1 with two lines (A1 2 @ 10, A2 3 @ 5), entered on its own screen as the VP page's test does.</summary>
     Friend Shared Sub Faktura(ByVal f As MainForm)
         Dim fak = Otvori(Of FaktureForm)(f, f.rpVP, f.btnVPFakture)
         Dim hf = fak.Handle
         Ucitaj(fak)
-        Assert.True(SacekajDok(Function() fak.GCZag.DataSource IsNot Nothing))
+        Assert.True(SacekajDok(Function() fak.GCZag.DataSource IsNot Nothing) AndAlso SacekajFakturu(fak))
         Klik(fak.btnNovoZaglavlje)
         ZatvoriPoruke(Sub() Unesi(fak.txtKupac, "K1"))
         Unesi(fak.txtKontoPar, "2110")
         Unesi(fak.txtObrJed, "1")
         Klik(fak.btnSnimiZag)
-        Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID)) > 0))
+        ' The saved header is focused and its (still empty) lines load on the screen's thread: their grid is bound before a line is added.
+        Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID)) > 0 AndAlso fak.GCSta.DataSource IsNot Nothing) AndAlso SacekajFakturu(fak))
         Klik(fak.btnNovaStavka)
         For Each st In {({"A1", 2D, 10D}), ({"A2", 3D, 5D})}
             Assert.True(Unesi(fak.txtSifra, CStr(st(0))))
@@ -434,6 +449,7 @@ Public Class JobsAlatiTests
         Assert.True(SacekajDok(Function() fak.GVSta.RowCount = 2 AndAlso Enumerable.Range(0, 2).All(Function(i) CInt(fak.GVSta.GetRowCellValue(i, fak.colRMS_ID)) > 0)))
         Klik(fak.btnOtkaziSta)
         Sacekaj(10)
+        Assert.True(SacekajFakturu(fak))
         ZatvoriPoruke(Sub() fak.Close())
     End Sub
 

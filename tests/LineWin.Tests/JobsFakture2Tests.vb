@@ -33,7 +33,7 @@ Public Class JobsFakture2Tests
                 Dim h = f.Handle
                 JobsAlatiTests.Faktura(f)
                 Dim fak = JobsKnjizenjeTests.Fakture(f)
-                Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso fak.GVSta.RowCount = 2))
+                Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso fak.GVSta.RowCount = 2) AndAlso JobsAlatiTests.SacekajFakturu(fak))
                 Klik(fak.btnIzmjeniZaglavlje)
                 Assert.False(fak.SCC.Enabled)
                 Assert.Equal("2110", fak.txtKontoPar.Text)
@@ -49,6 +49,7 @@ Public Class JobsFakture2Tests
                 Assert.True(poruke.Count = 0, String.Join("/", poruke))
                 Assert.True(fak.SCC.Enabled)
                 Sacekaj(10)
+                Assert.True(JobsAlatiTests.SacekajFakturu(fak))
                 ' A third line by its code after the header's change (A2 is on the invoice already: the question whether to add it again, answered yes).
                 Klik(fak.btnNovaStavka)
                 Dim uzeto = False
@@ -65,9 +66,10 @@ Public Class JobsFakture2Tests
                 Assert.True(SacekajDok(Function() fak.GVSta.RowCount = 3 AndAlso Enumerable.Range(0, 3).All(Function(i) CInt(fak.GVSta.GetRowCellValue(i, fak.colRMS_ID)) > 0)), String.Join("/", poruke))
                 Klik(fak.btnOtkaziSta)
                 Sacekaj(10)
+                Assert.True(JobsAlatiTests.SacekajFakturu(fak))
                 ZatvoriPoruke(Sub() fak.Close())
                 fak = JobsKnjizenjeTests.Fakture(f)
-                Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso fak.GVSta.RowCount = 3))
+                Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso fak.GVSta.RowCount = 3) AndAlso JobsAlatiTests.SacekajFakturu(fak))
                 Assert.Equal(59D, Enumerable.Range(0, 3).Sum(Function(i) CDec(fak.GVSta.GetRowCellValue(i, fak.colRMS_IZLAZVPV))))
                 ' The saved header as its button reads it from the server.
                 Klik(fak.btnIzmjeniZaglavlje)
@@ -77,6 +79,7 @@ Public Class JobsFakture2Tests
                 poruke = JobsAlatiTests.Odgovori(Sub() Klik(fak.btnSnimiZag))
                 Assert.True(poruke.Count = 0, String.Join("/", poruke))
                 Sacekaj(10)
+                Assert.True(JobsAlatiTests.SacekajFakturu(fak))
                 ZatvoriPoruke(Sub() fak.Close())
             End Using
         Finally
