@@ -258,10 +258,10 @@ Public Enum VrsteDokumenata As Int16
     RadniNalogInterniZavrseno = 142
     RadniNalogInterniZavrseno4 = 143
     ''' <summary>
-    ''' The service reports UpitnaDatumiForm opens (its myPosiljalac): 1005 and 1006 are the free
-    ''' numbers between its report senders 1001-1004 and 1007.
+    ''' The service reports UpitnaDatumiForm opens (its myPosiljalac): 1004 is its sender for the
+    ''' service reports (the periodic, consumers', mileage and TUS reports it offers).
     ''' </summary>
-    CarReportPeriodicni = 1005
+    CarReportPeriodicni = 1004
     CarReportKontrolni = 1006
 
 

@@ -125,23 +125,24 @@ Partial Public Class Store
                 Case "Stalna_Izvjestaj5Polja"
                     ' The assets' lists on a day (ListReport5Grupa "StalnaListe"): each asset with posted lines by document
                     ' date up to the day, F1 code, F2 name, F3 debit (purchase), F4 credit (written off), F5 balance, GRUPA its
-                    ' group's name (iVrsta 1, 4, 12: its cost centre's), and the group's accounts the report filters by.
+                    ' group's name (iVrsta 1, 4, 12: its cost centre's), the group's accounts and the asset's text (SS_TEXT) the
+                    ' report filters by; the scrapped (iVrsta 3): only the assets with a scrapping line (RASS) up to the day.
                     Dim naDan = CDate(ulaz("Datum")).Date
                     Dim jedinice = SSRedovi(firma, "ObrJed")
                     Dim t As New DataTable("DTFields5Group")
-                    For Each k In {"F1", "F2", "F3:Decimal", "F4:Decimal", "F5:Decimal", "GRUPA", "NG_KONTO", "NG_KONTOAM", "NG_KONTOISP", "NG_KONTORAS"}
+                    For Each k In {"F1", "F2", "F3:Decimal", "F4:Decimal", "F5:Decimal", "GRUPA", "NG_KONTO", "NG_KONTOAM", "NG_KONTOISP", "NG_KONTORAS", "SS_TEXT"}
                         Dim d = k.Split(":"c)
                         t.Columns.Add(d(0), If(d.Length > 1, GetType(Decimal), GetType(String)))
                     Next
                     For Each s In sredstva
                         Dim sifra = Convert.ToString(s("SS_SIFRA"))
                         Dim njegove = linije.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("SSM_SIFRA")) = sifra AndAlso True.Equals(x("SSM_KNJIZENO")) AndAlso Not IsDBNull(x("SSM_DATDOK")) AndAlso CDate(x("SSM_DATDOK")).Date <= naDan).ToList()
-                        If njegove.Count = 0 Then Continue For
+                        If njegove.Count = 0 OrElse (CInt(ulaz("iVrsta")) = 3 AndAlso Not njegove.Any(Function(x) Convert.ToString(x("SSM_VN")) = "RASS")) Then Continue For
                         Dim dug = njegove.Sum(Function(x) SSIznos(x, "SSM_DUGUJE")), pot = njegove.Sum(Function(x) SSIznos(x, "SSM_POTRAZUJE"))
                         Dim g = grupa(sifra)
                         Dim oj = jedinice.FirstOrDefault(Function(j) Convert.ToString(j("OJ_ID")) = Convert.ToString(s("SS_OBRJED")))
                         Dim grupaNaziv = If({1, 4, 12}.Contains(CInt(ulaz("iVrsta"))), If(oj Is Nothing, DBNull.Value, oj("OJ_NAZIV")), If(g Is Nothing, DBNull.Value, g("NG_NAZIV")))
-                        t.Rows.Add(sifra, s("SS_NAZIV"), dug, pot, dug - pot, grupaNaziv, If(g Is Nothing, DBNull.Value, g("NG_KONTO")), If(g Is Nothing, DBNull.Value, g("NG_KONTOAM")), If(g Is Nothing, DBNull.Value, g("NG_KONTOISP")), If(g Is Nothing, DBNull.Value, g("NG_KONTORAS")))
+                        t.Rows.Add(sifra, s("SS_NAZIV"), dug, pot, dug - pot, grupaNaziv, If(g Is Nothing, DBNull.Value, g("NG_KONTO")), If(g Is Nothing, DBNull.Value, g("NG_KONTOAM")), If(g Is Nothing, DBNull.Value, g("NG_KONTOISP")), If(g Is Nothing, DBNull.Value, g("NG_KONTORAS")), If(s.Table.Columns.Contains("SS_TEXT"), s("SS_TEXT"), DBNull.Value))
                     Next
                     Dim odgovor As New DataSet("DS_Reports1")
                     odgovor.Tables.Add(t)
