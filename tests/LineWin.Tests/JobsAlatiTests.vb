@@ -234,7 +234,14 @@ Public Class JobsAlatiTests
         Sifre()
         Using f As New MainForm
             Dim h = f.Handle
-            Dim u = Pokreni(Of UgovoriTenderiForm)(f, f.rpALATI, f.ALUgovoriKupci)
+            ' The screen as a person has it, with its handle before it loads: under Mono, Invoke on a form without one runs
+            ' on the calling thread, so the load's and the saves' answers would change the bound tables off the screen's thread.
+            Dim ugovori = Function()
+                              Dim s = Otvori(Of UgovoriTenderiForm)(f, f.rpALATI, f.ALUgovoriKupci)
+                              Dim hs = s.Handle
+                              Return Ucitaj(s)
+                          End Function
+            Dim u = ugovori()
             Assert.True(SacekajDok(Function() TypeOf u.GCZag.DataSource Is DataTable))
             Klik(u.btnNovoZaglavlje)
             u.txtBroj.Text = "UG-7"
@@ -264,7 +271,7 @@ Public Class JobsAlatiTests
             u.ceKolicina.EditValue = 150D
             poruke = TekstoviPoruka(Sub() Klik(u.btnSnimiSta))
             Assert.True(poruke.Count = 0, String.Join(Environment.NewLine, poruke))
-            Sacekaj(5)
+            Assert.True(SacekajFakturu(u))
             ' The delete: A2, as the Delete key in the items' grid asks for it.
             u.GVSta.ClearSelection()
             u.GVSta.FocusedRowHandle = red("A2")
@@ -278,7 +285,7 @@ Public Class JobsAlatiTests
             Assert.Equal(prije + 1, Application.OpenForms.Count)
             Application.OpenForms.Cast(Of Form)().Last().Close()
             u.Close()
-            u = Pokreni(Of UgovoriTenderiForm)(f, f.rpALATI, f.ALUgovoriKupci)
+            u = ugovori()
             Assert.True(SacekajDok(Function() u.GVZag.RowCount = 1))
             Assert.True(SacekajDok(Function() u.GVSta.RowCount = 1))
             Assert.Equal("A1", CStr(u.GVSta.GetRowCellValue(0, u.colUGS_SIFRA)))
@@ -410,13 +417,14 @@ Public Class JobsAlatiTests
     End Sub
 
     ''' <summary>
-    ''' Waits, as a person waits for the invoice screen to show what it loads before the next step, until the screen's own
-    ''' background threads (the years, the headers, the focused invoice's lines, a line article's stock and last purchase,
-    ''' the saves) have come back: a step taken before that races them (a new line before the lines' table is there, the
-    ''' years' answer while the header is entered, the screen closed under a late answer).
+    ''' Waits, as a person waits for a screen (the invoice's, the contract's) to show what it loads before the next
+    ''' step, until the screen's own background threads (the years, the headers, the focused invoice's lines, a line
+    ''' article's stock and last purchase, the saves) have come back: a step taken before that races them (a new line
+    ''' before the lines' table is there, the years' answer while the header is entered, the screen closed under a late
+    ''' answer).
     ''' </summary>
-    Friend Shared Function SacekajFakturu(ByVal fak As FaktureForm) As Boolean
-        Dim niti = GetType(FaktureForm).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(p) p.FieldType Is GetType(Threading.Thread)).ToList()
+    Friend Shared Function SacekajFakturu(Of F As Form)(ByVal fak As F) As Boolean
+        Dim niti = GetType(F).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(p) p.FieldType Is GetType(Threading.Thread)).ToList()
         Return SacekajDok(Function() niti.All(Function(p)
                                                   Dim t = CType(p.GetValue(fak), Threading.Thread)
                                                   Return t Is Nothing OrElse Not t.IsAlive
