@@ -19,10 +19,6 @@ Public Class JobsAVRTests
         server.Stop()
     End Sub
 
-    Private Shared Function Redak(ByVal g As DevExpress.XtraGrid.Views.Grid.GridView, ByVal kolona As String, ByVal vrijednost As Object) As Integer
-        Return Enumerable.Range(0, g.RowCount).First(Function(i) Convert.ToString(g.GetRowCellValue(i, kolona)) = Convert.ToString(vrijednost))
-    End Function
-
     ''' <summary>Order 10-1 of the journal's entry screen: 1900 debit 1200 (POL-1) and 600 (ZAK-2), 4320 credit 1800.</summary>
     Private Shared Sub Nalog(ByVal f As MainForm, ByVal d As GKDnevniForm)
         Klik(d.btnNovi)
@@ -63,7 +59,7 @@ Public Class JobsAVRTests
                 Assert.True(SacekajDok(Function() d.GViewTree.RowCount = 1 AndAlso d.GView.RowCount = 3))
                 ' The journal's AVR menu on each prepaid line: its installments and its counter account.
                 For Each avr In {({"POL-1", "12", "5500"}), ({"ZAK-2", "6", "5510"})}
-                    d.GView.FocusedRowHandle = Redak(d.GView, "GKM_DOK", avr(0))
+                    d.GView.FocusedRowHandle = d.GView.LocateByValue(0, "GKM_DOK", avr(0))
                     d.cm_AVR.PerformClick()
                     Dim s = JobsAlatiTests.Ucitaj(f.MdiChildren.OfType(Of GKSingleForm)().Single())
                     Assert.Equal("AVR", s.MRUGalrania1.EditValue)
@@ -78,7 +74,7 @@ Public Class JobsAVRTests
 
                 Dim a = JobsAlatiTests.Pokreni(Of ALAVRManagerForm)(f, f.rpALATI, f.ALAVR)
                 Assert.Equal(2, a.GView.RowCount)
-                Dim pol = Redak(a.GView, "GKM_DOK", "POL-1")
+                Dim pol = a.GView.LocateByValue(0, "GKM_DOK", "POL-1")
                 Assert.Equal(1200D, CDec(a.GView.GetRowCellValue(pol, "OSTALO")))
                 Assert.Equal(12, CInt(a.GView.GetRowCellValue(pol, "GKM_GALRANIA2")))
                 Assert.Equal("5500", a.GView.GetRowCellValue(pol, "GKM_PROTUKONTO"))
@@ -104,8 +100,8 @@ Public Class JobsAVRTests
 
                 ' One installment of each: 100 of 1200 over 12, 100 of 600 over 6.
                 a = JobsAlatiTests.Pokreni(Of ALAVRManagerForm)(f, f.rpALATI, f.ALAVR)
-                pol = Redak(a.GView, "GKM_DOK", "POL-1")
-                Dim zak = Redak(a.GView, "GKM_DOK", "ZAK-2")
+                pol = a.GView.LocateByValue(0, "GKM_DOK", "POL-1")
+                Dim zak = a.GView.LocateByValue(0, "GKM_DOK", "ZAK-2")
                 Assert.Equal(100D, CDec(a.GView.GetRowCellValue(pol, "RAZGRANICENO")))
                 Assert.Equal(1100D, CDec(a.GView.GetRowCellValue(pol, "OSTALO")))
                 Assert.Equal(500D, CDec(a.GView.GetRowCellValue(zak, "OSTALO")))

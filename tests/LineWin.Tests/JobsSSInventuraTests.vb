@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports System.Windows.Forms
 Imports LineWin
 
@@ -67,12 +66,12 @@ Public Class JobsSSInventuraTests
             Dim inv = JobsStalnaTests.Pokreni(Of SSInventura)(f, f.rpSiS, f.SSInvetura)
             Zaglavlje(inv)
             ' The auxiliary document chosen in the dialog (JobsStalna3Tests.Dijalog); gives the messages shown.
-            Dim izDokumenta = Function(dok As String) CInt(GetType(JobsStalna3Tests).GetMethod("Dijalog", BindingFlags.NonPublic Or BindingFlags.Static).MakeGenericMethod(GetType(SSInventuraIzPomDok)).Invoke(Nothing, {New Action(Sub() JobsStalnaTests.KlikStavke(inv.btnIzPomDok)),
-                                                             New Action(Of SSInventuraIzPomDok)(Sub(d)
-                                                                                                    Assert.Equal(2, d.GVDnevni.RowCount)
-                                                                                                    d.GVDnevni.FocusedRowHandle = d.GVDnevni.LocateByValue(0, d.colPZ_DOK, dok)
-                                                                                                    Klik(d.btnSave)
-                                                                                                End Sub)}))
+            Dim izDokumenta = Function(dok As String) JobsStalna3Tests.Dijalog(Of SSInventuraIzPomDok)(Sub() JobsStalnaTests.KlikStavke(inv.btnIzPomDok),
+                                                                                        Sub(d)
+                                                                                            Assert.Equal(2, d.GVDnevni.RowCount)
+                                                                                            d.GVDnevni.FocusedRowHandle = d.GVDnevni.LocateByValue(0, d.colPZ_DOK, dok)
+                                                                                            Klik(d.btnSave)
+                                                                                        End Sub)
             Dim status = Function() {"100", "101"}.Select(Function(s) CStr(inv.GVSta.GetRowCellValue(inv.GVSta.LocateByValue(0, inv.colIS_SIFRA, s), inv.colSTATUS))).ToArray()
             ' The mistake: POP-2 names a code no asset has; the refusal is shown and nothing is taken.
             Assert.Equal(1, izDokumenta("POP-2"))

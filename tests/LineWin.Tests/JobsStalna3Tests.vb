@@ -21,7 +21,7 @@ Public Class JobsStalna3Tests
     End Sub
 
     ''' <summary>Runs the call; the modal window of type T it opens is handed to the action (then closed), any other is closed; gives how many others came.</summary>
-    Private Shared Function Dijalog(Of T As Form)(ByVal poziv As Action, ByVal radnja As Action(Of T)) As Integer
+    Friend Shared Function Dijalog(Of T As Form)(ByVal poziv As Action, ByVal radnja As Action(Of T)) As Integer
         Dim poruke As Integer = 0
         Dim greska As Exception = Nothing
         Dim odgovoreni As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
