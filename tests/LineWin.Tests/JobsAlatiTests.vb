@@ -309,7 +309,13 @@ Public Class JobsAlatiTests
         Try
             Using f As New MainForm
                 Dim h = f.Handle
-                Dim n = Pokreni(Of NormativiForm)(f, f.rpALATI, f.ALRascjepi)
+                ' With its handle before it loads, as the contract screen above: Mono runs Invoke on the caller without one.
+                Dim rascjepi = Function()
+                                   Dim s = Otvori(Of NormativiForm)(f, f.rpALATI, f.ALRascjepi)
+                                   Dim hs = s.Handle
+                                   Return Ucitaj(s)
+                               End Function
+                Dim n = rascjepi()
                 Assert.Equal(LR(2559, -1) & " (" & LR(1365, -1) & ")", n.Text)
                 Assert.True(SacekajDok(Function() n.GCZag.DataSource IsNot Nothing))
                 Assert.Equal(0, n.GVZag.RowCount)
@@ -330,7 +336,7 @@ Public Class JobsAlatiTests
                 Klik(n.btnOtkaziSta)
                 Sacekaj(10)
                 n.Close()
-                n = Pokreni(Of NormativiForm)(f, f.rpALATI, f.ALRascjepi)
+                n = rascjepi()
                 Assert.True(SacekajDok(Function() n.GVZag.RowCount = 1))
                 Assert.Equal("A1", n.GVZag.GetFocusedRowCellValue(n.colNOZ_SIFRA))
                 Assert.True(SacekajDok(Function() n.GVSta.RowCount = 2))
