@@ -303,6 +303,7 @@ Partial Public Class ArtikliForm
         btnZamjeniSifru.Enabled = True
         btnPreuzmiZadnji.Enabled = False
         ClearFields()
+        bSlikaPromjenjena = False
         GCSklad.Visible = False
         Skladista.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
         Dim lSifra As String = GView.GetRowCellValue(GView.FocusedRowHandle, colART_SIFRA)
