@@ -2,9 +2,10 @@ Imports System.IO
 Imports System.Windows.Forms
 Imports LineWin
 
-' Jobs re-checked after an earlier stop left them: the articles' edit (SIFArtikli -> ArtikliForm) and its picture, with
-' the main window started as JobsHotelTests starts it (its seeded articles) and the stand-in cloud server
-' (stubs/CloudServer, in-process on 127.0.0.1) keeping the pictures the screen uploads.
+' Jobs re-checked after an earlier stop left them: the articles' edit (SIFArtikli -> ArtikliForm) and its picture, the
+' CRM's codebook of the tasks' kinds (ALCRM -> CRMForm -> CRMTipoviVrste), with the main window started as JobsHotelTests
+' starts it (its seeded articles and partners) and the stand-in cloud server (stubs/CloudServer, in-process on 127.0.0.1)
+' keeping what the screens save.
 Public Class JobsRecheckCTests
     Implements IDisposable
 
@@ -49,6 +50,40 @@ Public Class JobsRecheckCTests
             Assert.NotNull(a.imgArtikal.Image)
             Klik(a.btnIzlaz)
             a.Close()
+        End Using
+    End Sub
+
+    ' AL "CRM" -> CRMForm, its option "sifrarnici" (2) -> CRMTipoviVrste: a new kind of type 2 with its two names saved; the
+    ' codebook opened again lists it under type 2 only; deleted (asked first: yes), it is gone when opened again.
+    <Fact>
+    Public Sub CrmKindsCodebookSavesAKindUnderItsTypeAndDeletesIt()
+        Using f = JobsHotelTests.Glavna()
+            Dim c = JobsAlatiTests.Ucitaj(JobsServisTests.Pokreni(Of CRMForm)(f, f.rpALATI, f.ALCRM))
+            Dim sifrarnik = Function() As CRMTipoviVrste
+                                c.cboOpcije.EditValue = 2S
+                                Dim s = Application.OpenForms.OfType(Of CRMTipoviVrste)().Single()
+                                s.GVTipovi.FocusedRowHandle = 2
+                                Return s
+                            End Function
+            Dim t = sifrarnik()
+            Assert.Equal(0, t.GVVrste.RowCount)
+            Klik(t.btnNovi)
+            t.txtNaziv.Text = "Sastanak" : t.txtNaziv2.Text = "Meeting"
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(t.btnPrintaj)))
+            t.Close()
+            t = sifrarnik()
+            Assert.Equal(1, t.GVVrste.RowCount)
+            Assert.Equal({"Sastanak", "Meeting"}, {CStr(t.GVVrste.GetRowCellValue(0, t.colVR_NAZIV)), CStr(t.GVVrste.GetRowCellValue(0, t.colVR_NAZIV2))})
+            t.GVTipovi.FocusedRowHandle = 3
+            Assert.Equal(0, t.GVVrste.RowCount)
+            t.GVTipovi.FocusedRowHandle = 2
+            t.GVVrste.FocusedRowHandle = 0
+            Assert.Equal(1, JobsHotelTests.Da(Sub() Klik(t.btnBrisi)))
+            t.Close()
+            t = sifrarnik()
+            Assert.Equal(0, t.GVVrste.RowCount)
+            t.Close()
+            c.Close()
         End Using
     End Sub
 
