@@ -93,7 +93,7 @@ Partial Public Class Store
 
     ''' <summary>Answers one operation: values holds its input by parameter name; the answer holds the Result under "" and the ByRef values by name.</summary>
     Public Function Obradi(op As Operacija, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
-        Dim slike = RecheckC(op, ulaz) : If slike IsNot Nothing Then Return slike ' an article's pictures by their pointer, and their delete (RecheckC.vb)
+        Dim slike = Podforme9(op, ulaz) : If slike IsNot Nothing Then Return slike ' an article's pictures by their pointer, and their delete (Podforme9.vb)
         ' Documents are files, not DataSets: a download gives back the bytes of an upload, or nothing.
         If op.Name.StartsWith("UploadDocument") Then
             SyncLock _lock

@@ -2,11 +2,11 @@ Imports System.IO
 Imports System.Windows.Forms
 Imports LineWin
 
-' Jobs re-checked after an earlier stop left them: the articles' edit (SIFArtikli -> ArtikliForm) and its picture, the
+' The articles' edit (SIFArtikli -> ArtikliForm) and its picture, the
 ' CRM's codebook of the tasks' kinds (ALCRM -> CRMForm -> CRMTipoviVrste), with the main window started as JobsHotelTests
 ' starts it (its seeded articles and partners) and the stand-in cloud server (stubs/CloudServer, in-process on 127.0.0.1)
 ' keeping what the screens save.
-Public Class JobsRecheckCTests
+Public Class JobsPodforme9Tests
     Implements IDisposable
 
     Private ReadOnly server As CloudServer.Server

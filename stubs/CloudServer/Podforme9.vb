@@ -10,7 +10,7 @@
 Partial Public Class Store
 
     ''' <summary>The answer of the pictures' read by a backslash pointer and of their delete, or Nothing for any other operation.</summary>
-    Private Function RecheckC(op As Operacija, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+    Private Function Podforme9(op As Operacija, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
         Dim s = Function(k As String) If(ulaz.ContainsKey(k), Convert.ToString(ulaz(k)), "")
         If op.Name = "DownloadDocument" AndAlso s("PointerFileName").Contains("\") Then
             Dim doc As Byte() = Nothing

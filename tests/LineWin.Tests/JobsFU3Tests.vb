@@ -1,9 +1,9 @@
 Imports System.IO
 Imports LineWin
 
-' A re-check of the FU page's code-list items (btnFUTarife, btnFUNapomene, btnFUNaciniPlacanja): from the FU page's
+' The FU page's code-list items (btnFUTarife, btnFUNapomene, btnFUNaciniPlacanja): from the FU page's
 ' ribbon they open the SIF page's screens on the kept rows, with the help chapters of the service invoices.
-Public Class JobsRecheckDTests
+Public Class JobsFU3Tests
     Implements IDisposable
 
     Private ReadOnly server As CloudServer.Server
