@@ -94,6 +94,7 @@ Partial Public Class Store
     ''' <summary>Answers one operation: values holds its input by parameter name; the answer holds the Result under "" and the ByRef values by name.</summary>
     Public Function Obradi(op As Operacija, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
         Dim slike = Podforme9(op, ulaz) : If slike IsNot Nothing Then Return slike ' an article's pictures by their pointer, and their delete (Podforme9.vb)
+        Dim raspored = Podforme10(op, ulaz) : If raspored IsNot Nothing Then Return raspored ' a journal line split over the cost units (Podforme10.vb)
         ' Documents are files, not DataSets: a download gives back the bytes of an upload, or nothing.
         If op.Name.StartsWith("UploadDocument") Then
             SyncLock _lock
