@@ -19,7 +19,8 @@ Partial Public Class classSklad
         End Try
         Try
             _clientApp.Invoke(New CallClientSlika(AddressOf CType(_clientApp, SkladForm).RefreshSlikaThreadEnd), poruka, _jeLiHeader, ms)
-        Catch ex As ObjectDisposedException
+        Catch ex As InvalidOperationException
+            ' The screen was closed meanwhile (disposed, or its handle gone): it takes no picture.
         End Try
     End Sub
 
