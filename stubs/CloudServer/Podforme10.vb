@@ -9,11 +9,11 @@
 ' as any other family's. The reposting itself (Preknjizavanje_Preknjizi_SaPorukom) is not worked out: named nowhere.
 Partial Public Class Store
 
-    ''' <summary>The answer of the journal line's split over the cost units, or Nothing for any other operation.</summary>
-    Private Function Podforme10(op As Operacija, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+    ''' <summary>The answer of the journal line's split over the cost units and of the reposting rules' list, or Nothing for any other operation.</summary>
+    Private Function Podforme10(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
         If op.Contract = "ICloudGK" AndAlso op.Name = "Preknjizavanje_PopulateGrid" Then
             SyncLock _lock
-                Dim ds = Kept(Convert.ToString(ulaz("FirmaID")), "Preknjizavanje", True)
+                Dim ds = Kept(firma, "Preknjizavanje", True)
                 If ds.Tables.Count = 0 Then ds.Tables.Add("tblPreknjizavanje")
                 For Each k In {"PRE_ID", "PRE_SAKONTA", "PRE_NAKONTO", "PRE_AKTIVNO"}
                     If Not ds.Tables(0).Columns.Contains(k) Then ds.Tables(0).Columns.Add(k, If(k = "PRE_ID", GetType(Integer), If(k = "PRE_AKTIVNO", GetType(Boolean), GetType(String))))
@@ -28,7 +28,7 @@ Partial Public Class Store
         End If
         If op.Contract <> "ICloudGK" OrElse op.Name <> "GKRasporedTroskova" OrElse True.Equals(ulaz("isStorno")) Then Return Nothing
         SyncLock _lock
-            Dim gk = Kept(Convert.ToString(ulaz("FirmaID")), "GKStavke", True).Tables(0)
+            Dim gk = Kept(firma, "GKStavke", True).Tables(0)
             Dim linija = gk.Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) Convert.ToString(r("GKM_ID")) = Convert.ToString(ulaz("ID")))
             If linija Is Nothing Then Return New Dictionary(Of String, Object) From {{"", "Stavka " & Convert.ToString(ulaz("ID")) & " ne postoji"}}
             Dim sljedeci = gk.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("GKM_ID"))).Max()

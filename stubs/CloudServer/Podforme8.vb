@@ -5,7 +5,7 @@
 ' (DnevnaKontrolaRokova, ROK_DnevnaKontrola): the lines of the kept documents of the day sent, with their expiry.
 ' The construction offer's dynamic plan (BuildDinPlanForm, CloudBuild DinPlan_PopulateSC): the offer's kept dated lines.
 ' The touch till's "to the room" (POSSobeForm, CloudHotel POS_PopulateGid): the stays of the hotel property of the till's warehouse.
-' The CRM's tasks (CrmZadaci below); the fiscal register's row after a ticket's save (Fiskalizacija_PopulateCurrentRow).
+' The CRM's tasks and the codebook of their kinds (CrmZadaci below); the fiscal register's row after a ticket's save (Fiskalizacija_PopulateCurrentRow).
 Partial Public Class Store
 
     ''' <summary>The answer of one of the operations above, or Nothing for any other operation.</summary>
@@ -119,7 +119,7 @@ Partial Public Class Store
                     ds.Tables.Add(t)
                 End SyncLock
                 Return New Dictionary(Of String, Object) From {{"", ds}, {"sMessage", ""}}
-            Case "CRM_PopulateGridPartneri", "CRM_GetVrstaDS", "CRM_SnimiTask", "CRM_PopulateGridTasks", "CRM_TaskGetRow", "CRM_LoadFields", "CRM_LoadFields2", "CRM_SnimiTask2"
+            Case "CRM_PopulateGridPartneri", "CRM_GetVrstaDS", "CRM_Vrste_Snimi", "CRM_Vrste_Brisi", "CRM_SnimiTask", "CRM_PopulateGridTasks", "CRM_TaskGetRow", "CRM_LoadFields", "CRM_LoadFields2", "CRM_SnimiTask2"
                 Return CrmZadaci(op, firma, ulaz)
         End Select
         Return Nothing
@@ -129,7 +129,8 @@ Partial Public Class Store
     ''' The CRM's tasks (CRMForm, CRMSingle, CRMSingle2; CloudAlati CRM_...), kept apart (family CRMTask): a save (CRM_SnimiTask)
     ''' keeps the task's row (DT1) under the next id when new, with its type (Tip), and its contacts' or colleagues' rows (DT2,
     ''' DT3) as its links; a reply (CRM_SnimiTask2) sets the task's status and answer and is kept with its time. The partners'
-    ''' list is the kept partners; a type's kinds (CRM_GetVrstaDS) the kept kinds (family CRMVrste: VR_ID, VR_TIPID, VR_NAZIV).
+    ''' list is the kept partners; a type's kinds (CRM_GetVrstaDS) the kept kinds (family CRMVrste: VR_ID, VR_TIPID, VR_NAZIV,
+''' VR_NAZIV2), which the codebook of the kinds saves (CRM_Vrste_Snimi) and deletes (CRM_Vrste_Brisi).
     ''' A task's row for the grids: the kind's and the partner's names; the type's and the status's names are the language
     ''' table's texts the program keys them by (CRM_TipNaziv 2992 + type, GetStatusNaziv 3000/538/1765): the stand-in has
     ''' no tables, so the keys, as the program's LR shows a missing text. A reply names no user: its name stays empty.
@@ -151,11 +152,30 @@ Partial Public Class Store
                     Return New Dictionary(Of String, Object) From {{"", odgovor}}
                 Case "CRM_GetVrstaDS"
                     Dim t = odgovor.Tables.Add("Vrste")
-                    t.Columns.Add("VR_ID", GetType(Integer)) : t.Columns.Add("VR_NAZIV")
+                    t.Columns.Add("VR_ID", GetType(Integer)) : t.Columns.Add("VR_NAZIV") : t.Columns.Add("VR_NAZIV2")
                     For Each v In vrste.Where(Function(x) s(x("VR_TIPID")) = s(ulaz("Tip")))
-                        t.Rows.Add(v("VR_ID"), v("VR_NAZIV"))
+                        t.Rows.Add(v("VR_ID"), v("VR_NAZIV"), If(v.Table.Columns.Contains("VR_NAZIV2"), v("VR_NAZIV2"), DBNull.Value))
                     Next
                     Return New Dictionary(Of String, Object) From {{"", odgovor}}
+                Case "CRM_Vrste_Snimi", "CRM_Vrste_Brisi"
+                    ' The codebook of the kinds (CRMTipoviVrste): VrstaID -1 saves a new kind under the next free VR_ID.
+                    Dim kv = Kept(firma, "CRMVrste", True)
+                    If kv.Tables.Count = 0 Then kv.Tables.Add("tblCRMVrste")
+                    Dim t = kv.Tables(0)
+                    For Each k In {"VR_ID", "VR_TIPID", "VR_NAZIV", "VR_NAZIV2"}.Where(Function(x) Not t.Columns.Contains(x))
+                        t.Columns.Add(k, If(k.EndsWith("ID"), GetType(Integer), GetType(String)))
+                    Next
+                    Dim red = t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) s(r("VR_ID")) = s(ulaz("VrstaID")))
+                    If op.Name = "CRM_Vrste_Brisi" Then
+                        If red IsNot Nothing Then t.Rows.Remove(red)
+                        Return New Dictionary(Of String, Object) From {{"", Nothing}}
+                    End If
+                    If red Is Nothing Then
+                        red = t.Rows.Add()
+                        red("VR_ID") = t.Rows.Cast(Of DataRow)().Where(Function(r) Not IsDBNull(r("VR_ID"))).Select(Function(r) CInt(r("VR_ID"))).DefaultIfEmpty(0).Max() + 1
+                    End If
+                    red("VR_TIPID") = ulaz("TipID") : red("VR_NAZIV") = ulaz("Naziv") : red("VR_NAZIV2") = ulaz("Naziv2")
+                    Return New Dictionary(Of String, Object) From {{"", red("VR_ID")}}
                 Case "CRM_SnimiTask"
                     Dim poslano = CType(ulaz("DS"), DataSet)
                     If Not ds.Tables.Contains("Taskovi") Then

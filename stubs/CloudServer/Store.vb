@@ -93,19 +93,26 @@ Partial Public Class Store
 
     ''' <summary>Answers one operation: values holds its input by parameter name; the answer holds the Result under "" and the ByRef values by name.</summary>
     Public Function Obradi(op As Operacija, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
-        Dim slike = Podforme9(op, ulaz) : If slike IsNot Nothing Then Return slike ' an article's pictures by their pointer, and their delete (Podforme9.vb)
-        Dim raspored = Podforme10(op, ulaz) : If raspored IsNot Nothing Then Return raspored ' a journal line split over the cost units (Podforme10.vb)
         ' Documents are files, not DataSets: a download gives back the bytes of an upload, or nothing.
         If op.Name.StartsWith("UploadDocument") Then
             SyncLock _lock
                 _dokumenti(ulaz("Firma") & "|" & ulaz("SubFolder") & "/" & ulaz("FileName")) = CType(ulaz("Doc"), Byte())
             End SyncLock
         ElseIf op.Name = "DownloadDocument" Then
+            ' An article's picture is read by the pointer "Artikli\<code><extension>" (classLoadImage): a backslash for the folder.
             Dim doc As Byte() = Nothing
             SyncLock _lock
-                _dokumenti.TryGetValue(ulaz("Firma") & "|" & ulaz("PointerFileName"), doc)
+                _dokumenti.TryGetValue(ulaz("Firma") & "|" & Convert.ToString(ulaz("PointerFileName")).Replace("\", "/"), doc)
             End SyncLock
             Return New Dictionary(Of String, Object) From {{"", doc}, {"sMessage", ""}}
+        ElseIf op.Contract = "ICloudArtikli" AndAlso op.Name = "DeleteImage" Then
+            ' An article's three pictures (ArtikliForm uploads the code, "_Large" and "_TS" to the folder Artikli).
+            SyncLock _lock
+                For Each dio In {"", "_Large", "_TS"}
+                    _dokumenti.Remove(ulaz("Firma") & "|Artikli/" & ulaz("sifraArtikla") & dio & ulaz("Extenzija"))
+                Next
+            End SyncLock
+            Return New Dictionary(Of String, Object) From {{"", Nothing}}
         End If
         Dim porodica As String = Nothing
         Dim vrsta = Razlozi(op.Name, porodica)
@@ -172,6 +179,7 @@ Partial Public Class Store
         Dim podforma5 = Podforme5(op, firma, ulaz) : If podforma5 IsNot Nothing Then Return podforma5 ' the calculations' sub-dialogs (Podforme5.vb)
         Dim podforma7 = Podforme7(op, firma, ulaz) : If podforma7 IsNot Nothing Then Return podforma7 ' the supplier price lists' own price list and min/max, a list's labels (Podforme7.vb)
         Dim podforma8 = Podforme8(op, firma, ulaz) : If podforma8 IsNot Nothing Then Return podforma8 ' the FEFO book's global change and daily control, the dynamic plan (Podforme8.vb)
+        Dim podforma10 = Podforme10(op, firma, ulaz) : If podforma10 IsNot Nothing Then Return podforma10 ' the journal's cost split and reposting rules (Podforme10.vb)
         Dim podforma6 = Podforme6(op, firma, ulaz) : If podforma6 IsNot Nothing Then Return podforma6 ' the wholesale invoice screen's sub-dialogs (Podforme6.vb)
         ' The goods inquiries, worked out from the goods documents that Roba.vb keeps (Kartice.vb).
         Dim upit = RobniUpiti(op, firma, ulaz)
