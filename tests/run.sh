@@ -20,7 +20,7 @@ else
     # A class that hangs (a message box no test answers) is stopped after 5 minutes. A class that fails, hangs, or whose
     # Mono process dies of a signal (the runtime's own crash, seen as a SIGSEGV while it compiles a service message's
     # XML serializer on a worker thread) or whose Xvfb gave no display, runs once more, and a Mono crash (SIGABRT/SIGSEGV)
-    # of that second run once again (seen twice in a row at a class's start) (the program's background threads race the tests now and then under load: see the README); both outputs are kept in the log. Mono now and then
+    # of that second run, or a second run without a display, once again (seen twice in a row at a class's start) (the program's background threads race the tests now and then under load: see the README); both outputs are kept in the log. Mono now and then
     # deadlocks unloading the tests' domain after the last test (a timer thread's abort ends in Environment.Exit): a process still there a minute
     # after "Finished" is stopped, and its class passes when its output names no failed test.
     for try in 1 2 3; do
@@ -37,7 +37,7 @@ else
       if [ $fertig -gt 60 ]; then
         if grep -q "\[FAIL\]" "$log"; then r=1; else echo "$c: passed; Mono hung unloading the tests' domain, stopped"; r=0; fi
       fi
-      if { [ $try = 1 ] && [ $r -ne 0 ]; } || { [ $try = 2 ] && { [ $r = 134 ] || [ $r = 139 ]; }; }; then echo "$c: failed (exit $r), once more"; cp "$log" "$out/$c.$try.log"; rm -f "$out/$c.xml"
+      if { [ $try = 1 ] && [ $r -ne 0 ]; } || { [ $try = 2 ] && { [ $r = 134 ] || [ $r = 139 ] || grep -q "Could not open display" "$log"; }; }; then echo "$c: failed (exit $r), once more"; cp "$log" "$out/$c.$try.log"; rm -f "$out/$c.xml"
       else break; fi
     done
     if [ $r -ne 0 ]; then rc=$r; echo "$c: exit $r"; fi
