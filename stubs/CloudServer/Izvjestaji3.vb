@@ -18,10 +18,7 @@ Partial Public Class Store
         If op.Contract = "ICloudRMServisi2" AndAlso op.Name = "PrintReports_LabeleAkcijske" Then Return LabeleAkcijske(firma, ulaz)
         If op.Contract = "ICloudRM" AndAlso (op.Name = "Fakture_OP_Manager" OrElse op.Name = "Fakture_OP_Manager_Fakture") Then Return OtplatniPlanovi(op, firma, ulaz)
         If op.Contract <> "ICloudGK" OrElse op.Name <> "GK_ZatvaranjeRacuna" Then Return Nothing
-        Dim desifriraj = GetType(LineWin.colDogadjaji).Assembly.GetType("LineWin.modPomocneFunkcije").GetMethod("DecryptString", BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic)
-        Dim poslano = Convert.ToString(ulaz("xNizPartnera"))
-        Dim lista = If(poslano.Length > 8, CStr(desifriraj.Invoke(Nothing, {poslano.Substring(8), poslano.Substring(0, 8)})), "")
-        Dim sifre = lista.Split(","c).Select(Function(s) s.Trim()).Where(Function(s) s.Length > 1 AndAlso s.StartsWith("'") AndAlso s.EndsWith("'")).Select(Function(s) s.Trim("'"c)).ToList()
+        Dim sifre = SifreIzListe(ulaz("xNizPartnera"))
         Dim naDan = CDate(ulaz("naDan")).Date
         Dim ios = CBool(ulaz("isIOS"))
         Dim t As New DataTable("DTZatvaranje")

@@ -91,6 +91,22 @@ Partial Public Class Store
         Return ds
     End Function
 
+    ''' <summary>
+    ''' A list the program sends framed as key &amp; EncryptString(list, key) (its 8-character key first), read with the
+    ''' program's own DecryptString; "" when nothing was sent. The one reading of such lists in the stand-in.
+    ''' </summary>
+    Friend Shared Function Desifrirano(poslano As Object) As String
+        Dim s = Convert.ToString(poslano)
+        If s.Length <= 8 Then Return ""
+        Dim desifriraj = GetType(LineWin.colDogadjaji).Assembly.GetType("LineWin.modPomocneFunkcije").GetMethod("DecryptString", BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic)
+        Return CStr(desifriraj.Invoke(Nothing, {s.Substring(8), s.Substring(0, 8)}))
+    End Function
+
+    ''' <summary>The quoted codes of such a list ("'P1','P2'" gives P1 and P2); none when it names no quoted code.</summary>
+    Friend Shared Function SifreIzListe(poslano As Object) As List(Of String)
+        Return Desifrirano(poslano).Split(","c).Select(Function(s) s.Trim()).Where(Function(s) s.Length > 1 AndAlso s.StartsWith("'") AndAlso s.EndsWith("'")).Select(Function(s) s.Trim("'"c)).ToList()
+    End Function
+
     ''' <summary>Answers one operation: values holds its input by parameter name; the answer holds the Result under "" and the ByRef values by name.</summary>
     Public Function Obradi(op As Operacija, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
         ' Documents are files, not DataSets: a download gives back the bytes of an upload, or nothing.
