@@ -26,6 +26,10 @@ Public Class GKZatvaranjePoGrupama
 
         PopulateGridObrJed()
 
+        ' The partners' list, whose checked rows the CSV and Excel exports read, is filled here too: nothing else fills it
+        ' before "show inactive" is ticked, and the exports failed on its empty grid.
+        PopulateGrid()
+
         PopulateCboPeriodi()
 
         ' The string is built day first, as in DatumiPrijedlog_Vrati.

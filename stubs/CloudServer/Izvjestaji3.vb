@@ -11,24 +11,25 @@ Partial Public Class Store
     ''' GK_ZatvaranjeRacuna: the open documents (table DTZatvaranje, the report's columns PARTNER, NAZIV, RACUN, DATUM, DPO, DANI,
     ''' IZNOS, ZATVORENO, OTVORENO) of the customers' (isKupci, account type 152) or suppliers' (153) accounts posted by the day,
     ''' per document when isPoDok, else closed chronologically; without isIOS only those due by the day. The partners come as the
-    ''' program's EncryptString makes them (its 8-character key first) of "'P1','P2'", read with the program's own DecryptString;
-    ''' a list naming no quoted code is every partner. DANI is the days from the due day to the day.
+    ''' program's EncryptString makes them (its 8-character key first) of "'P1','P2'", read with the program's own DecryptString
+    ''' (Zatvaranja.vb's IzabraniPartneri: "SviSveSva" is every partner, an empty list none). DANI is the days from the due day
+    ''' to the day; ID (the invoice line's GKM_ID), KONTO, OBRJED and OPIS for the closing screens that hand a row back.
     ''' </summary>
     Private Function Izvjestaji3(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
         If op.Contract = "ICloudRMServisi2" AndAlso op.Name = "PrintReports_LabeleAkcijske" Then Return LabeleAkcijske(firma, ulaz)
         If op.Contract = "ICloudRM" AndAlso (op.Name = "Fakture_OP_Manager" OrElse op.Name = "Fakture_OP_Manager_Fakture") Then Return OtplatniPlanovi(op, firma, ulaz)
         If op.Contract <> "ICloudGK" OrElse op.Name <> "GK_ZatvaranjeRacuna" Then Return Nothing
-        Dim sifre = SifreIzListe(ulaz("xNizPartnera"))
+        Dim partneri = IzabraniPartneri(ulaz("xNizPartnera"))
         Dim naDan = CDate(ulaz("naDan")).Date
         Dim ios = CBool(ulaz("isIOS"))
         Dim t As New DataTable("DTZatvaranje")
-        For Each k In {"PARTNER", "NAZIV", "RACUN", "DATUM", "DPO", "DANI", "IZNOS", "ZATVORENO", "OTVORENO"}
-            t.Columns.Add(k, If(k.StartsWith("DAT") OrElse k = "DPO", GetType(Date), If(k = "DANI", GetType(Integer), If({"IZNOS", "ZATVORENO", "OTVORENO"}.Contains(k), GetType(Decimal), GetType(String)))))
+        For Each k In {"PARTNER", "NAZIV", "RACUN", "DATUM", "DPO", "DANI", "IZNOS", "ZATVORENO", "OTVORENO", "ID", "KONTO", "OBRJED", "OPIS"}
+            t.Columns.Add(k, If(k.StartsWith("DAT") OrElse k = "DPO", GetType(Date), If(k = "DANI" OrElse k = "ID", GetType(Integer), If({"IZNOS", "ZATVORENO", "OTVORENO"}.Contains(k), GetType(Decimal), GetType(String)))))
         Next
         Dim stavke = DokumentiPartnera(firma, If(CBool(ulaz("isKupci")), "152", "153"), naDan, Not CBool(ulaz("isPoDok")),
-                                       Function(r) sifre.Count = 0 OrElse sifre.Contains(Convert.ToString(r("GKM_PARTNER"))))
+                                       Function(r) partneri(Convert.ToString(r("GKM_PARTNER"))))
         For Each s In stavke.Where(Function(x) (ios OrElse x.Dpo <= naDan) AndAlso x.Iznos - x.Zatvoreno <> 0D).OrderBy(Function(x) x.Partner).ThenBy(Function(x) x.Dpo)
-            t.Rows.Add(s.Partner, NazivPartnera(firma, s.Partner), s.Dok, s.Datum, s.Dpo, CInt((naDan - s.Dpo).TotalDays), s.Iznos, s.Zatvoreno, s.Iznos - s.Zatvoreno)
+            t.Rows.Add(s.Partner, NazivPartnera(firma, s.Partner), s.Dok, s.Datum, s.Dpo, CInt((naDan - s.Dpo).TotalDays), s.Iznos, s.Zatvoreno, s.Iznos - s.Zatvoreno, s.ID, s.Konto, s.ObrJed, s.Opis)
         Next
         Dim odgovor As New DataSet("DTZatvaranje")
         odgovor.Tables.Add(t)

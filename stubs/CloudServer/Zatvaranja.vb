@@ -8,7 +8,7 @@ Partial Public Class Store
     ''' <summary>A partner's document on one account: the invoice's amount and what the other side closed of it.</summary>
     Private Class OtvorenaStavka
         Public ID As Integer
-        Public Konto As String, Partner As String, Dok As String, ObrJed As String
+        Public Konto As String, Partner As String, Dok As String, ObrJed As String, Opis As String
         Public Datum As Date, Dpo As Date
         Public Iznos As Decimal, Zatvoreno As Decimal
     End Class
@@ -28,7 +28,7 @@ Partial Public Class Store
         Dim racun = Function(r As DataRow) Iznos(r, If(tip = "153", "GKM_POTRAZUJE", "GKM_DUGUJE"))
         Dim uplata = Function(r As DataRow) Iznos(r, If(tip = "153", "GKM_DUGUJE", "GKM_POTRAZUJE"))
         Dim nova = Function(r As DataRow) New OtvorenaStavka With {.ID = CInt(r("GKM_ID")), .Konto = Convert.ToString(r("GKM_KONTO")), .Partner = Convert.ToString(r("GKM_PARTNER")),
-                                                                    .Dok = Convert.ToString(r("GKM_DOK")), .ObrJed = Convert.ToString(r("GKM_OBRJED")), .Datum = datum(r),
+                                                                    .Dok = Convert.ToString(r("GKM_DOK")), .ObrJed = Convert.ToString(r("GKM_OBRJED")), .Opis = Convert.ToString(r("GKM_OPIS")), .Datum = datum(r),
                                                                     .Dpo = If(IsDBNull(r("GKM_DPO")), datum(r), CDate(r("GKM_DPO")).Date)}
         Dim lista As New List(Of OtvorenaStavka)
         For Each g In stavke.GroupBy(Function(r) Convert.ToString(r("GKM_PARTNER")) & "|" & Convert.ToString(r("GKM_KONTO")))
@@ -53,6 +53,130 @@ Partial Public Class Store
             End If
         Next
         Return lista
+    End Function
+
+    ''' <summary>
+    ''' The partners a list sent encrypted names (Store.SifreIzListe): every partner for the program's "SviSveSva", else only
+    ''' the quoted codes (none for an empty list).
+    ''' </summary>
+    Private Shared Function IzabraniPartneri(poslano As Object) As Func(Of String, Boolean)
+        If Desifrirano(poslano) = "SviSveSva" Then Return Function(p) True
+        Dim sifre = SifreIzListe(poslano)
+        Return Function(p) sifre.Contains(p)
+    End Function
+
+    ''' <summary>
+    ''' GK_AnalizaRizikaPoGrupama (GKZatvaranjePoGrupama -> AnalizaRizikaGrupeRpt): the customers' (account type 152)
+    ''' documents dated in the period and open at its end (per document when isPoDok, else closed chronologically) of the
+    ''' partners sent encrypted and of the cost centres sent as their OJ_PLUKASE (comma-joined; "SviSveSva" every one), one
+    ''' row a partner: Nedospjelo not yet due at the period's end, Dospjelo1 due 0 to GrupaDo1 days, Dospjelo31 to
+    ''' GrupaDo2, Dospjelo61 to GrupaDo3, Dospjelo91 to GrupaDo4, Dospjelo121 more, Ukupno all (the names of
+    ''' AnalizaRizikaReport's table).
+    ''' </summary>
+    Private Function AnalizaRizikaPoGrupama(firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        Dim partneri = IzabraniPartneri(ulaz("xNizPartnera"))
+        Dim jedinice = Convert.ToString(ulaz("sNizObrJedPLU")).Split(","c).Select(Function(x) x.Trim()).ToList()
+        Dim sveJedinice = jedinice.Contains("SviSveSva")
+        Dim ojIds As New List(Of String)
+        SyncLock _lock
+            Dim oj = Kept(firma, "ObrJed", False)
+            If oj IsNot Nothing AndAlso oj.Tables.Count > 0 Then ojIds = oj.Tables(0).Rows.Cast(Of DataRow)().Where(Function(r) jedinice.Contains(Tekst(r, "OJ_PLUKASE"))).Select(Function(r) Tekst(r, "OJ_ID")).ToList()
+        End SyncLock
+        Dim od = CDate(ulaz("odDatuma")).Date, doDat = CDate(ulaz("doDatuma")).Date
+        Dim granice = {"GrupaDo1", "GrupaDo2", "GrupaDo3", "GrupaDo4"}.Select(Function(k) CInt(ulaz(k))).ToArray()
+        Dim kolone = {"Nedospjelo", "Dospjelo1", "Dospjelo31", "Dospjelo61", "Dospjelo91", "Dospjelo121", "Ukupno"}
+        Dim t As New DataTable("DTAnalizaRizika")
+        t.Columns.Add("Partner") : t.Columns.Add("PartnerNaziv")
+        For Each k In kolone
+            t.Columns.Add(k, GetType(Decimal))
+        Next
+        Dim stavke = DokumentiPartnera(firma, "152", doDat, Not CBool(ulaz("isPoDok")),
+                                       Function(r) partneri(Convert.ToString(r("GKM_PARTNER"))) AndAlso (sveJedinice OrElse ojIds.Contains(Convert.ToString(r("GKM_OBRJED")))))
+        For Each g In stavke.Where(Function(x) x.Datum >= od AndAlso x.Iznos - x.Zatvoreno <> 0D).GroupBy(Function(x) x.Partner).OrderBy(Function(x) x.Key)
+            Dim n = t.NewRow()
+            n("Partner") = g.Key : n("PartnerNaziv") = NazivPartnera(firma, g.Key)
+            For Each k In kolone
+                n(k) = 0D
+            Next
+            For Each s In g
+                Dim dana = CInt((doDat - s.Dpo).TotalDays)
+                Dim grupa = If(dana < 0, 0, 1 + granice.Count(Function(x) dana > x))
+                n(kolone(grupa)) = CDec(n(kolone(grupa))) + s.Iznos - s.Zatvoreno
+                n("Ukupno") = CDec(n("Ukupno")) + s.Iznos - s.Zatvoreno
+            Next
+            t.Rows.Add(n)
+        Next
+        Dim odgovor As New DataSet("AnalizaRizika")
+        odgovor.Tables.Add(t)
+        Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMsg", ""}}
+    End Function
+
+    ''' <summary>
+    ''' The manual closing (GKZatvaranjeManual): GK_Rucno_Racuni the invoices (ID the line's GKM_ID, RACUN, DATUM, DPO, IZNOS,
+    ''' ZATVORENO what the payments linked to it pay, OTVORENO) of the partner sent encrypted, only the open ones when asked;
+    ''' GK_Rucno_Uplate_Slobodne a partner's payments linked to no invoice, _Vezane those linked to the invoice VezniID (ID,
+    ''' RACUN, DATUM, IZNOS, OPIS); GK_Rucno_Update_Vezni links a payment (its GKM_VEZNIID), GK_RazduziVezni unlinks it;
+    ''' GK_Rucno_Auto links each free payment, oldest first, to the oldest invoice still open. Nothing for other operations.
+    ''' </summary>
+    Private Function RucnoZatvaranje(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        If Not {"GK_Rucno_Racuni", "GK_Rucno_Uplate_Slobodne", "GK_Rucno_Uplate_Vezane", "GK_Rucno_Update_Vezni", "GK_RazduziVezni", "GK_Rucno_Auto"}.Contains(op.Name) Then Return Nothing
+        Dim tip = If(ulaz.ContainsKey("isKupci") AndAlso Not CBool(ulaz("isKupci")), "153", "152")
+        Dim vezni = Function(r As DataRow) If(IsDBNull(r("GKM_VEZNIID")), 0, CInt(r("GKM_VEZNIID")))
+        Dim datum = Function(r As DataRow) CDate(If(IsDBNull(r("GKM_DATDOK")), r("GKM_DATNALOG"), r("GKM_DATDOK"))).Date
+        Dim tipovi As New Dictionary(Of String, String)
+        Knjizenja(firma, tipovi)
+        SyncLock _lock
+            Dim gk = Kept(firma, "GKStavke", False)
+            Dim tipKonta = Function(r As DataRow) If(tipovi.ContainsKey(Convert.ToString(r("GKM_KONTO"))), tipovi(Convert.ToString(r("GKM_KONTO"))), Convert.ToString(r("K_TIPKONTA")))
+            Dim linije = If(gk Is Nothing OrElse gk.Tables.Count = 0, New List(Of DataRow), gk.Tables(0).Rows.Cast(Of DataRow)().Where(Function(r) tipKonta(r) = tip).OrderBy(Function(r) datum(r)).ThenBy(Function(r) CInt(r("GKM_ID"))).ToList())
+            Dim racun = Function(r As DataRow) Iznos(r, If(tip = "153", "GKM_POTRAZUJE", "GKM_DUGUJE"))
+            Dim uplata = Function(r As DataRow) Iznos(r, If(tip = "153", "GKM_DUGUJE", "GKM_POTRAZUJE"))
+            Dim placeno = Function(id As Integer) linije.Where(Function(x) vezni(x) = id).Sum(Function(x) uplata(x))
+            Dim uplate = Function(uslov As Func(Of DataRow, Boolean))
+                             Dim u As New DataTable("Uplate")
+                             u.Columns.Add("ID", GetType(Integer)) : u.Columns.Add("RACUN") : u.Columns.Add("DATUM", GetType(Date)) : u.Columns.Add("IZNOS", GetType(Decimal)) : u.Columns.Add("OPIS")
+                             For Each r In linije.Where(Function(x) uplata(x) <> 0D AndAlso uslov(x))
+                                 u.Rows.Add(r("GKM_ID"), r("GKM_DOK"), datum(r), uplata(r), r("GKM_OPIS"))
+                             Next
+                             Dim ds As New DataSet("Uplate")
+                             ds.Tables.Add(u)
+                             Return New Dictionary(Of String, Object) From {{"", ds}}
+                         End Function
+            Select Case op.Name
+                Case "GK_Rucno_Racuni"
+                    Dim partneri = IzabraniPartneri(ulaz("xNizPartnera"))
+                    Dim t As New DataTable("Racuni")
+                    For Each k In {"ID", "RACUN", "DATUM", "DPO", "IZNOS", "ZATVORENO", "OTVORENO"}
+                        t.Columns.Add(k, If(k = "ID", GetType(Integer), If(k.StartsWith("DAT") OrElse k = "DPO", GetType(Date), If(k = "RACUN", GetType(String), GetType(Decimal)))))
+                    Next
+                    For Each r In linije.Where(Function(x) racun(x) <> 0D AndAlso partneri(Convert.ToString(x("GKM_PARTNER"))))
+                        Dim zatvoreno = placeno(CInt(r("GKM_ID")))
+                        If CBool(ulaz("SamoOtvoreniRacuni")) AndAlso racun(r) - zatvoreno = 0D Then Continue For
+                        t.Rows.Add(r("GKM_ID"), r("GKM_DOK"), datum(r), If(IsDBNull(r("GKM_DPO")), datum(r), r("GKM_DPO")), racun(r), zatvoreno, racun(r) - zatvoreno)
+                    Next
+                    Dim ds As New DataSet("Racuni")
+                    ds.Tables.Add(t)
+                    Return New Dictionary(Of String, Object) From {{"", ds}, {"sMessage", ""}}
+                Case "GK_Rucno_Uplate_Slobodne"
+                    Dim partner = Convert.ToString(ulaz("Partner"))
+                    Return uplate(Function(x) Convert.ToString(x("GKM_PARTNER")) = partner AndAlso vezni(x) = 0)
+                Case "GK_Rucno_Uplate_Vezane"
+                    Return uplate(Function(x) vezni(x) = CInt(ulaz("VezniID")) AndAlso vezni(x) <> 0)
+                Case "GK_Rucno_Update_Vezni", "GK_RazduziVezni"
+                    Dim r = linije.FirstOrDefault(Function(x) CInt(x("GKM_ID")) = CInt(ulaz("GKMID")))
+                    If r IsNot Nothing Then r("GKM_VEZNIID") = If(op.Name = "GK_RazduziVezni", CObj(DBNull.Value), CInt(ulaz("VezniID")))
+                    Return New Dictionary(Of String, Object)
+                Case Else
+                    Dim partner = Convert.ToString(ulaz("Partner"))
+                    Dim svoje = linije.Where(Function(x) Convert.ToString(x("GKM_PARTNER")) = partner).ToList()
+                    For Each u In svoje.Where(Function(x) uplata(x) <> 0D AndAlso vezni(x) = 0)
+                        Dim otvoren = svoje.FirstOrDefault(Function(x) racun(x) <> 0D AndAlso racun(x) - placeno(CInt(x("GKM_ID"))) > 0D)
+                        If otvoren Is Nothing Then Exit For
+                        u("GKM_VEZNIID") = CInt(otvoren("GKM_ID"))
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", ""}}
+            End Select
+        End SyncLock
     End Function
 
     Private Function NazivPartnera(firma As String, sifra As String) As String
@@ -109,7 +233,9 @@ Partial Public Class Store
     End Sub
 
     Private Function Zatvaranja(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        If op.Contract = "ICloudRMServisi6" AndAlso op.Name = "GK_AnalizaRizikaPoGrupama" Then Return AnalizaRizikaPoGrupama(firma, ulaz)
         If op.Contract <> "ICloudGK" Then Return Nothing
+        Dim rucno = RucnoZatvaranje(op, firma, ulaz) : If rucno IsNot Nothing Then Return rucno
         Dim tekst = Function(k As String) Convert.ToString(ulaz(k)).Trim()
         Select Case op.Name
             ' The due receivables up to a day (DospPotDokForm): a customer's documents (all customers' when none is given),

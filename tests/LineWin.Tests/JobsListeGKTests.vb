@@ -1,0 +1,119 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports LineWin
+
+' The closing and risk screens whose chosen partners the program sends its server encrypted (key & EncryptString(list,
+' key)): each run from its ribbon item on orders posted through the journal's own save; the stand-in reads the list
+' (Store.Desifrirano / SifreIzListe) and answers for the chosen partners only (stubs/CloudServer/Zatvaranja.vb).
+Public Class JobsListeGKTests
+    Implements IDisposable
+
+    Private server As CloudServer.Server
+
+    Public Sub New()
+        Prijavi()
+        server = StandInServer()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        server.Stop()
+    End Sub
+
+    ''' <summary>Runs the call; the save dialog it opens gets the file's path and its Save button as a person saves it.</summary>
+    Private Shared Sub Sacuvaj(ByVal putanja As String, ByVal poziv As Action)
+        Dim sve As Func(Of Control, IEnumerable(Of Control)) = Function(c) c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(sve(x)))
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim m = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal)
+                                   If m Is Nothing Then Exit Sub
+                                   sve(m).OfType(Of ComboBox)().First(Function(x) x.DropDownStyle = ComboBoxStyle.DropDown).Text = putanja
+                                   sve(m).OfType(Of Button)().First(Function(x) x.Text.Replace("&", "") = "Save").PerformClick()
+                               End Sub
+            t.Start()
+            poziv()
+            t.Stop()
+        End Using
+    End Sub
+
+    ' The risk analysis by due-date groups (GKIzvjestajGrupeAnalizaRizika -> GKZatvaranjePoGrupama -> AnalizaRizikaGrupeRpt,
+    ' CloudRMServisi6 GK_AnalizaRizikaPoGrupama) of today's invoices to P1 (unit 1, 100), P2 (unit 2, 200) and P3 (unit 3,
+    ' 300): with no unit ticked a warning and no print; units 1 and 2 print P1 and P2, not P3. The CSV export (Print's menu)
+    ' of partners P1 and P3 ticked writes their invoices, not P2's.
+    <Fact>
+    Public Sub RiskAnalysisAndExportGiveTheChosenUnitsAndPartners()
+        Dim folder = Path.Combine(Path.GetTempPath(), "JobsListeGK_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Dim ds As New DataSet("ObrJed")
+        Dim t = ds.Tables.Add("tblObrJed")
+        For Each k In {"OJ_ID", "OJ_NAZIV", "OJ_Aktivno", "OJ_PLUKASE"}
+            t.Columns.Add(k)
+        Next
+        For Each i In {1, 2, 3}
+            t.Rows.Add(CStr(i), "Jedinica " & i, 1, i)
+        Next
+        ds.WriteXml(Path.Combine(folder, "ObrJed.xml"), XmlWriteMode.IgnoreSchema)
+        server.Stop()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, folder, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+        classObrJed.QueueObrJed(1)
+        JobsGKUpitTests.NaloziSPartnerima()
+        Dim d = {CStr(Today.Year), CStr(Today.Month), CStr(Today.Day)}
+        JobsGKUpitTests.Knjizi({"10", "8", d(0), d(1), d(2), "2110", "P1", "Kupac Jedan", "100", "0", "1", "Jedinica 1"}, {"10", "8", d(0), d(1), d(2), "2110", "P2", "Kupac Dva", "200", "0", "2", "Jedinica 2"},
+                               {"10", "8", d(0), d(1), d(2), "2110", "P3", "Ostali Tri", "300", "0", "3", "Jedinica 3"}, {"10", "8", d(0), d(1), d(2), "6110", "", "", "0", "600"})
+        Dim csv = Path.Combine(folder, "ios.csv")
+        Using f As New MainForm
+            Dim z = JobsGKUpitTests.Prikazi(Of GKZatvaranjePoGrupama)(f, f.GKIzvjestajGrupeAnalizaRizika)
+            z.gViewObrJed.ClearSelection()
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(z.btnPrintaj)))
+            For Each i In Enumerable.Range(0, z.gViewObrJed.RowCount).Where(Function(x) CInt(z.gViewObrJed.GetDataRow(x)("OJ_PLUKASE")) < 3)
+                z.gViewObrJed.SelectRow(i)
+            Next
+            Dim tekst = JobsBezMenija2Tests.TekstPregleda(Sub() Klik(z.btnPrintaj))
+            Assert.Contains("Kupac Jedan", tekst) : Assert.Contains("Kupac Dva", tekst) : Assert.DoesNotContain("Ostali Tri", tekst)
+            Dim izbor = CType(GetType(GKZatvaranjePoGrupama).GetField("selektiranO", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(z), GridCheckMarkSelection)
+            For Each i In Enumerable.Range(0, z.GView.RowCount).Where(Function(x) {"P1", "P3"}.Contains(CStr(z.GView.GetDataRow(x)("P_SIFRA"))))
+                izbor.SelectRow(i, True)
+            Next
+            Sacuvaj(csv, Sub() GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(z.popupPrint_CSV, New Object() {Nothing}))
+            z.Close()
+        End Using
+        Dim redovi = File.ReadAllLines(csv).Skip(1).Where(Function(x) x.Trim() <> "").ToList()
+        Assert.Equal({"P1", "P3"}, redovi.Select(Function(x) x.Split(";"c)(0)).Distinct().OrderBy(Function(x) x))
+        Assert.Contains(redovi, Function(x) x.StartsWith("P3;") AndAlso x.Contains(";300"))
+        Directory.Delete(folder, True)
+    End Sub
+
+    ' The manual closing (gkKupciRucnoZatvaranje -> GKZatvaranjeManual, GK_Rucno_*): P1's invoices DOK-5 (50) and DOK-3
+    ' (300), not P2's DOK-3 (200), and its free payment DOK-7 (100); Vezi for P2, who has no payment, changes nothing; the
+    ' payment linked to DOK-3 leaves it 200 open, is listed under it and is free no more.
+    <Fact>
+    Public Sub ManualClosingListsTheChosenPartnersInvoicesAndLinksAPayment()
+        JobsGKUpitTests.NaloziSPartnerima()
+        JobsGKUpitTests.Konta({"2040", "Blagajna", "151"})
+        JobsGKUpitTests.Knjizi({"30", "7", JobsGKUpitTests.G, "3", "20", "2040", "", "", "100", "0"}, {"30", "7", JobsGKUpitTests.G, "3", "20", "2110", "P1", "Kupac Jedan", "0", "100"})
+        Using f As New MainForm
+            Dim z = JobsGKUpitTests.Prikazi(Of GKZatvaranjeManual)(f, f.gkKupciRucnoZatvaranje)
+            Dim redovi = Function(g As DevExpress.XtraGrid.Views.Grid.GridView) Enumerable.Range(0, g.RowCount).Select(Function(i) CStr(g.GetDataRow(i)("RACUN")) & ":" & CDec(g.GetDataRow(i)(If(g Is z.GVRacuni, "OTVORENO", "IZNOS"))).ToString("0")).ToList()
+            Dim partner = Sub(sifra As String) z.GVPartneri.FocusedRowHandle = Enumerable.Range(0, z.GVPartneri.RowCount).First(Function(i) CStr(z.GVPartneri.GetDataRow(i)("P_SIFRA")) = sifra)
+            partner("P2")
+            Klik(z.btnVezi)
+            Assert.Equal({"DOK-3:200"}, redovi(z.GVRacuni))
+            partner("P1")
+            Assert.Equal({"DOK-5:50", "DOK-3:300"}, redovi(z.GVRacuni))
+            Assert.Equal({"DOK-7:100"}, redovi(z.GVSlobodne))
+            z.GVRacuni.FocusedRowHandle = 1
+            z.GVSlobodne.FocusedRowHandle = 0
+            Klik(z.btnVezi)
+            Assert.True(SacekajDok(Function()
+                                       z.UcitajRacune()
+                                       Return redovi(z.GVSlobodne).Count = 0
+                                   End Function))
+            z.GVRacuni.FocusedRowHandle = 1
+            Assert.Equal({"DOK-5:50", "DOK-3:200"}, redovi(z.GVRacuni))
+            Assert.Equal({"DOK-7:100"}, redovi(z.GVVezane))
+            z.Close()
+        End Using
+    End Sub
+
+End Class
