@@ -140,7 +140,8 @@ Public Class VirmaniDobavForm
                 rowVirmani("VI_OD") = DBNull.Value
                 rowVirmani("VI_DO") = DBNull.Value
                 rowVirmani("VI_TIPVIRMANA") = 0
-                rowVirmani("VI_SELECT") = BooleanUBit(True)
+                ' The orders' table holds VI_SELECT as a Boolean (VirmaniForm writes BitUBoolean(1)); the bit's text "1" was refused.
+                rowVirmani("VI_SELECT") = BitUBoolean(1)
                 rowVirmani("VI_TIP") = LR(153, -1)
 
                 Dim id As Integer = 0
@@ -202,7 +203,7 @@ Public Class VirmaniDobavForm
             rowVirmani1("VI_OD") = DBNull.Value
             rowVirmani1("VI_DO") = DBNull.Value
             rowVirmani1("VI_TIPVIRMANA") = 0
-            rowVirmani1("VI_SELECT") = BooleanUBit(True)
+            rowVirmani1("VI_SELECT") = BitUBoolean(1)
             rowVirmani1("VI_TIP") = LR(153, -1)
 
             Dim id As Integer = 0

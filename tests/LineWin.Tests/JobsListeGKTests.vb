@@ -116,4 +116,101 @@ Public Class JobsListeGKTests
         End Using
     End Sub
 
+    ''' <summary>Runs the call; the dialog of type T it opens gets the action, then is closed if still open; other modal windows (message boxes) are closed and counted.</summary>
+    Private Shared Function UDijalogu(Of T As Form)(ByVal poziv As Action, ByVal radnja As Action(Of T)) As Integer
+        Dim poruke As Integer = 0, greska As Exception = Nothing
+        Dim vidjeni As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
+        Using tajmer As New Timer With {.Interval = 100}
+            AddHandler tajmer.Tick, Sub()
+                                        Dim f = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal AndAlso Not vidjeni.Contains(x))
+                                        If f Is Nothing Then Exit Sub
+                                        vidjeni.Add(f)
+                                        If Not TypeOf f Is T Then poruke += 1 : f.Close() : Exit Sub
+                                        f.BeginInvoke(New Action(Sub()
+                                                                     Try
+                                                                         radnja(CType(f, T))
+                                                                     Catch ex As Exception
+                                                                         greska = ex
+                                                                     End Try
+                                                                     If Not f.IsDisposed Then f.Close()
+                                                                 End Sub))
+                                    End Sub
+            tajmer.Start()
+            poziv()
+            tajmer.Stop()
+        End Using
+        If greska IsNot Nothing Then Throw New Exception("In the dialog", greska)
+        Return poruke
+    End Function
+
+    ''' <summary>A screen's check-mark selection of its grid.</summary>
+    Private Shared Function Izbor(ByVal forma As Form) As GridCheckMarkSelection
+        Dim polje = forma.GetType().GetField("selektiranO", BindingFlags.NonPublic Or BindingFlags.Instance)
+        If polje Is Nothing Then polje = forma.GetType().GetField("_selektiranO", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Return CType(polje.GetValue(forma), GridCheckMarkSelection)
+    End Function
+
+    ' The payment's closing of invoices (GKUnosPodataka -> GKDnevniForm -> GKSingleForm, the partner's label ->
+    ' GKZatvaranjeForm, GK_ZatvaranjeRacuna) of P1's payment of 350 on a customer account: P1's invoices DOK-5 (50) and DOK-3
+    ' (300) are listed, not P2's DOK-3 (200); closing with none ticked warns.
+    <Fact>
+    Public Sub PaymentClosingListsTheChosenPartnersInvoices()
+        JobsGKTests.SifreZaNalog()
+        Using f As New MainForm
+            Dim d = JobsGKUpitTests.Prikazi(Of GKDnevniForm)(f, f.GKUnosPodataka)
+            JobsGKUpitTests.NaloziSPartnerima()
+            Klik(d.btnNovi)
+            Dim s = f.MdiChildren.OfType(Of GKSingleForm)().Single()
+            GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(s, New Object() {EventArgs.Empty})
+            s.LookUpVN.EditValue = "10"
+            JobsGKExportTests.Potvrdi(s.LookUpVN)
+            s.txtBrojNaloga.Text = "11"
+            s.deDatumNaloga.EditValue = Today
+            s.txtKonto.Text = "2110"
+            JobsGKExportTests.Potvrdi(s.txtKonto)
+            s.txtPartner.Text = "P1"
+            JobsGKExportTests.Potvrdi(s.txtPartner)
+            s.deDatumDok.EditValue = Today
+            s.cePotrazuje.EditValue = 350D
+            Dim racuni As List(Of String) = Nothing
+            Assert.Equal(1, UDijalogu(Of GKZatvaranjeForm)(Sub() Klik(s.lblPartner),
+                                                           Sub(z)
+                                                               racuni = Enumerable.Range(0, z.GView.RowCount).Select(Function(i) CStr(z.GView.GetRowCellValue(i, "PARTNER") & ":" & z.GView.GetRowCellValue(i, "RACUN") & ":" & CDec(z.GView.GetRowCellValue(i, "IZNOS")).ToString("0"))).ToList()
+                                                               Klik(z.btnZatvaranje)
+                                                           End Sub))
+            Assert.Equal({"P1:DOK-5:50", "P1:DOK-3:300"}, racuni)
+            s.Close()
+            d.Close()
+        End Using
+    End Sub
+
+    ' The suppliers' payment orders (ALVirmani -> VirmaniForm, option "Virmani - dobavljaci" -> VirmaniDobavForm,
+    ' GK_ZatvaranjeRacuna of the supplier sent encrypted) of P1, who is owed DOK-4 (150) and DOK-9 (80), P2 DOK-9 (60):
+    ' P1's two invoices are listed, not P2's; "transfer" with none ticked warns; both ticked become two orders on the screen.
+    <Fact>
+    Public Sub SupplierPaymentOrdersAreMadeOfTheChosenSuppliersTickedInvoices()
+        JobsGKUpitTests.NaloziSPartnerima()
+        JobsGKUpitTests.Knjizi({"10", "9", JobsGKUpitTests.G, "3", "12", "5010", "", "", "140", "0"}, {"10", "9", JobsGKUpitTests.G, "3", "12", "4320", "P1", "Kupac Jedan", "0", "80"},
+                               {"10", "9", JobsGKUpitTests.G, "3", "12", "4320", "P2", "Kupac Dva", "0", "60"})
+        Using f As New MainForm
+            Dim v = Otvori(Of VirmaniForm)(f, f.rpALATI, f.ALVirmani)
+            GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(v, New Object() {EventArgs.Empty})
+            Dim racuni As List(Of String) = Nothing
+            Assert.Equal(1, UDijalogu(Of VirmaniDobavForm)(Sub() v.comboOpcije.SelectedIndex = 5,
+                                                           Sub(z)
+                                                               z.txtDobavljac.Text = "P1"
+                                                               JobsBezMenija2Tests.NapustiPolje(z.txtDobavljac)
+                                                               Klik(z.btnOsvjezi)
+                                                               racuni = Enumerable.Range(0, z.GView.RowCount).Select(Function(i) CStr(z.GView.GetRowCellValue(i, "RACUN") & ":" & CDec(z.GView.GetRowCellValue(i, "OTVORENO")).ToString("0"))).ToList()
+                                                               Klik(z.btnPrenesi)
+                                                               Izbor(z).SelectRow(0, True) : Izbor(z).SelectRow(1, True)
+                                                               Klik(z.btnPrenesi)
+                                                           End Sub))
+            Assert.Equal({"DOK-4:150", "DOK-9:80"}, racuni)
+            Dim redovi = CType(v.GControl.DataSource, DataTable).Rows.Cast(Of DataRow)()
+            Assert.Equal({"DOK-4:150", "DOK-9:80"}, redovi.Select(Function(r) r("VI_PNB") & ":" & CDec(r("VI_KM")).ToString("0")).OrderBy(Function(x) x))
+            v.Close()
+        End Using
+    End Sub
+
 End Class
