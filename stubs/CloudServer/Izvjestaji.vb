@@ -9,7 +9,7 @@
 ' Report_RealizacijeRazno: the invoices' (kinds 2x) lines in the period: KOLICINA out, VRIJEDNOST at the price chosen,
 ' nv the purchase value, MARZA, PDV and POPUST the lines' margin, tax and discount values, MARZAPOS the margin in % of nv.
 ' The collective invoice's print (CloudRM PrintFakturaZbirna): the partner's invoices' (or pro-formas') lines in the period
-' (Faktura) and their tax per tariff (Porezi). The shifts' turnover (PrometSmjene_PoDatumuReport / _PoSmjeniReport, per receipt):
+' (Faktura; none when the partner's type, P_TIPPARTNERA, is not among the types sent encrypted, NizTipova) and their tax per tariff (Porezi). The shifts' turnover (PrometSmjene_PoDatumuReport / _PoSmjeniReport, per receipt):
 ' the till receipts of the warehouse in the period or shifts with their amount, payments, tax and categories. The payments'
 ' pivot (CloudRMServisi2 FaktureNaciniPlacanja_Pivotkontrola): each kept payment of the warehouse's documents with its document;
 ' the turnover by payment method (CloudRMServisi Fakture_PrometPoNacinuPlacanja): those payments summed per method and group.
@@ -232,8 +232,11 @@ Partial Public Class Store
         Dim sklad = Convert.ToString(ulaz("NizSkladista")).Split(","c).Select(Function(x) x.Trim()).ToList()
         Dim grupe = Convert.ToString(ulaz("sNizGrupa")).Split(","c).Select(Function(x) x.Trim()).Where(Function(x) x <> "").ToList()
         Dim odDana = CDate(ulaz("OdDat")).Date, doDana = CDate(ulaz("DoDat")).Date
+        Dim tipovi = SifreIzListe(ulaz("NizTipova"))
         SyncLock _lock
             Dim artikli = Redovi(Kept(firma, "Artikli", False))
+            Dim kupac = Redovi(Kept(firma, "Partneri", False)).FirstOrDefault(Function(x) Convert.ToString(x("P_SIFRA")) = Convert.ToString(ulaz("Partner")))
+            If tipovi.Count > 0 AndAlso Not tipovi.Contains(Tekst(kupac, "P_TIPPARTNERA")) Then Return odgovor
             Dim robno = Kept(firma, "Robno", False)
             If vrsta = 0 OrElse robno Is Nothing OrElse Not robno.Tables.Contains("tblRMZag") Then Return odgovor
             For Each z In robno.Tables("tblRMZag").Rows.Cast(Of DataRow)().Where(Function(x) Not IsDBNull(x("RMZ_VD")) AndAlso CInt(x("RMZ_VD")) \ 10 = vrsta + 1 AndAlso

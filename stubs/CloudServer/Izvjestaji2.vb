@@ -14,7 +14,7 @@
 ' (ArtikalInfo_ProdajaNabavkaMjeseci_Selrenia: invoiced out and calculated in per month of the day's year and the one before)
 ' and the articles by producer (Report_ArtiProizRazno: the lines of the chosen warehouses, groups, producers and cost
 ' centres in the period per article under the grouping fields, quantities and values in and out at the chosen price and the
-' lines' margins in and out; the encrypted partner types are not read).
+' lines' margins in and out; the partner types sent encrypted, "|"-joined, narrow them to the documents of such partners).
 Partial Public Class Store
 
     ''' <summary>The answer of one of these reports, or Nothing for any other operation.</summary>
@@ -118,12 +118,13 @@ Partial Public Class Store
                 ' cost centres (recipients) sent (a table not sent: all), per article under the grouping fields (GroupPolja, in order:
                 ' producer, group, cost centre, warehouse, partner type; each by its name): quantities in and out, the stock, the values
                 ' in (DUGUJE) and out (POTRAZUJE) at the price chosen (KontrolnoPolje 1 purchase, 2 selling, 3 retail), their
-                ' difference, and the margins in and out (the lines' RMS_ULAZMARZAV, RMS_IZLAZMARZAV). The partner types come
-                ' encrypted and are not read.
+                ' difference, and the margins in and out (the lines' RMS_ULAZMARZAV, RMS_IZLAZMARZAV). The partner types (table
+                ' TipPartnera, its one value encrypted, P_TIPPARTNERA "|"-joined) take the documents of partners of those types.
                 Dim izbor = CType(ulaz("DS"), DataSet)
                 Dim od = CDate(ulaz("odDatuma")).Date, doDat = CDate(ulaz("doDatuma")).Date
                 Dim lista = Function(tabela As String) If(izbor IsNot Nothing AndAlso izbor.Tables.Contains(tabela), izbor.Tables(tabela).Rows.Cast(Of DataRow)().Select(Function(r) Convert.ToString(r(0))).ToList(), Nothing)
                 Dim sklad = lista("tblSklad"), grp = lista("tblArtGrupe"), proiz = If(lista("Proizvodjaci"), lista("Uvoznici")), oj = If(lista("ObrJed"), lista("Primaoci"))
+                Dim tipovi = If(lista("TipPartnera") Is Nothing, Nothing, lista("TipPartnera").SelectMany(Function(x) Desifrirano(x).Split("|"c)).ToList())
                 Dim obrJed = Redovi(Kept(firma, "ObrJed", False)), skladista = Redovi(Kept(firma, "Sklad", False))
                 Dim partner = Function(sifra As String) partneri.FirstOrDefault(Function(x) Tekst(x, "P_SIFRA") = sifra)
                 Dim proizvodjac = Function(a As DataRow) If(CInt(ulaz("ProizvUvoznik")) = 0, Tekst(a, "ART_PROIZVID"), Tekst(a, "ART_UVOZNIK"))
@@ -143,7 +144,7 @@ Partial Public Class Store
                 Dim cijena = {"NV", "NV", "VPV", "MPV"}(Math.Max(0, Math.Min(3, CInt(ulaz("KontrolnoPolje")))))
                 Dim odabrane = robna.Where(Function(x) dan(x) >= od AndAlso dan(x) <= doDat AndAlso (sklad Is Nothing OrElse sklad.Contains(Tekst(zag(x), "RMZ_SKLADISTE"))) AndAlso
                                                         (grp Is Nothing OrElse grp.Contains(Tekst(artikal(x), "ART_GRUPA"))) AndAlso (proiz Is Nothing OrElse proiz.Contains(Tekst(partner(proizvodjac(artikal(x))), "P_PLUKASE"))) AndAlso
-                                                        (oj Is Nothing OrElse oj.Contains(primalac(zag(x))))).ToList()
+                                                        (oj Is Nothing OrElse oj.Contains(primalac(zag(x)))) AndAlso (tipovi Is Nothing OrElse tipovi.Contains(Tekst(partner(Tekst(zag(x), "RMZ_PARTNER")), "P_TIPPARTNERA")))).ToList()
                 For Each k In {"GRUPA1", "GRUPA2", "GRUPA3", "GRUPA4", "GRUPA5", "SIFRA", "NAZIV"}
                     t.Columns.Add(k)
                 Next

@@ -16,7 +16,7 @@ Partial Public Class Store
 
     Private Shared ReadOnly PlaceOperacije As String() = {"SnimiObracun", "PopulateGridSta", "LoadSta", "SnimiStavku", "BrisiStavku", "BrisiMultiStavke", "BrisiObracun",
         "DodajOsnovicuSvimRadnicima", "DodajNaknaduSvimRadnicima", "AzurirajDatumIsplate", "OsnoviceDodaciSifrarnik_PopulateLookup",
-        "Statistika_Kadrovska", "Statistika_Osnovice", "Statistika_Dodaci", "Statistika_Obustave"}
+        "Statistika_Kadrovska", "Statistika_Osnovice", "Statistika_Dodaci", "Statistika_Obustave", "DodajRadnikeObracunu"}
 
     ''' <summary>The kept lines' tables (family PlaceSta), made with their columns at the first use.</summary>
     Private Function PlaceTabele(firma As String) As DataSet
@@ -52,6 +52,51 @@ Partial Public Class Store
 
     Private Function PlataRadnik(firma As String, sifra As Object) As DataRow
         Return SSRedovi(firma, "Partneri").FirstOrDefault(Function(x) Convert.ToString(x("P_SIFRA")) = Convert.ToString(sifra))
+    End Function
+
+    ''' <summary>A worker's new line (id given) in the payroll, with the card's coefficients and the header's rates.</summary>
+    Private Shared Sub NovaStavkaPlate(stavke As DataTable, zagId As Integer, p As DataRow, zag As DataRow, id As Integer)
+        Dim st = stavke.NewRow()
+        st("PLS_ID") = id : st("PLZ_ID") = zagId : st("PLS_RADNIK") = p("P_SIFRA")
+        For Each k In {"BENEFICIRANISTAZ", "BENEFICIRANISTEPEN", "KOEFPLATE", "DODATNIKOEF", "MR_GOD", "MR_KOEF", "LICNI_KOEF_ODBITKA"}
+            If p.Table.Columns.Contains("P_" & k) AndAlso Not IsDBNull(p("P_" & k)) Then st("PLS_" & k) = Math.Abs(CDec(p("P_" & k)))
+        Next
+        PlataStope(st, zag)
+        st("PLS_VRSTAISPLATE") = CShort(SSIznos(zag, "PLZ_VrstaIsplate")) : st("PLS_DATUM_VRIJEME") = Date.Now
+        stavke.Rows.Add(st)
+    End Sub
+
+    ''' <summary>
+    ''' The RS specification DL2/DL3 of the contracts for work (UgovoriOD_SpecifikacijaRS_DL2/DL3_Izvjestaj): one row (table RS_DL1)
+    ''' for each kept contract (family UgovoriOD) whose UG_ID is in the list sent (xNiz, ids comma-joined, encrypted), with its
+    ''' contractor's name and JIB (OPCINA empty: the card keeps no municipality), its gross, reduction, contributions (pension PIO, health ZO; the rest 0: the
+    ''' contract keeps no other), tax base, tax and net, and its cost unit's JIB (OJ_JIB).
+    ''' </summary>
+    Private Function SpecifikacijaUgovora(firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        Dim t As New DataTable("RS_DL1")
+        t.Columns.Add("RBR", GetType(Integer))
+        For Each k In {"IME", "JIB", "OPCINA", "OJ_JIB"}
+            t.Columns.Add(k)
+        Next
+        For Each k In {"SATI", "BRUTO", "UMANJENJE", "PIO", "ZO", "ZN", "DZ", "UKDOP", "OSNOBRPOR", "OSNPOR", "POREZ", "POVRAT", "NETO"}
+            t.Columns.Add(k, GetType(Decimal)).DefaultValue = 0D
+        Next
+        Dim ids = Desifrirano(ulaz("xNiz")).Split(","c).Select(Function(x) x.Trim()).ToList()
+        SyncLock _lock
+            For Each u In SSRedovi(firma, "UgovoriOD").Where(Function(r) ids.Contains(Convert.ToString(r("UG_ID")))).OrderBy(Function(r) CInt(r("UG_ID")))
+                Dim p = PlataRadnik(firma, u("UG_PARTNER"))
+                Dim oj = Red(firma, "ObrJed", "OJ_ID", u("UG_OBRJED"))
+                Dim n = t.NewRow()
+                n("RBR") = t.Rows.Count + 1 : n("IME") = Tekst(p, "P_NAZIV") : n("JIB") = Tekst(p, "P_JIB") : n("OJ_JIB") = Tekst(oj, "OJ_JIB")
+                n("BRUTO") = SSIznos(u, "UG_BRUTO") : n("UMANJENJE") = SSIznos(u, "UG_OLAKSICAIZNOS") : n("PIO") = SSIznos(u, "UG_PIOIZNOS") : n("ZO") = SSIznos(u, "UG_ZDRIZNOS")
+                n("UKDOP") = SSIznos(u, "UG_PIOIZNOS") + SSIznos(u, "UG_ZDRIZNOS") : n("OSNOBRPOR") = SSIznos(u, "UG_OSNOVICA") : n("OSNPOR") = SSIznos(u, "UG_OSNOVICAPOREZ")
+                n("POREZ") = SSIznos(u, "UG_POREZIZNOS") : n("NETO") = SSIznos(u, "UG_NETO")
+                t.Rows.Add(n)
+            Next
+        End SyncLock
+        Dim odgovor As New DataSet("PlateDataSet")
+        odgovor.Tables.Add(t)
+        Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
     End Function
 
     Private Shared Function PlataDjeca(t As DataTable, plsId As Object) As DataRow()
@@ -113,6 +158,7 @@ Partial Public Class Store
     Private Function Place(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
         If op.Contract = "ICloudCommon" AndAlso {"Statistika_Snimi", "Statistika_Combo", "Statistika_Load", "Statistika_BrisiDefiniciju"}.Contains(op.Name) Then Return StatistikaDefinicije(op, firma, ulaz)
         If op.Contract = "ISolreRel" AndAlso {"Evidencija_Snimi", "Evidencija_Load", "Evidencija_Brisi", "Evidencija_PopulatePeriod", "Evidencija_PopulateOdjel", "Evidencija_PopulateZaposleni", "Evidencija_PopulateCBORadnici", "Evidencija_PopulateGrid", "Evidencija_DopuniSateDnevne", "TimeSheet_Novi"}.Contains(op.Name) Then Return Evidencija(op, firma, ulaz)
+        If op.Contract = "ISolreRel" AndAlso (op.Name = "UgovoriOD_SpecifikacijaRS_DL2_Izvjestaj" OrElse op.Name = "UgovoriOD_SpecifikacijaRS_DL3_Izvjestaj") Then Return SpecifikacijaUgovora(firma, ulaz)
         If op.Contract <> "ISolreRel" OrElse Not PlaceOperacije.Contains(op.Name) Then Return Nothing
         Dim gotovo = New Dictionary(Of String, Object) From {{"", True}, {"sMessage", ""}}
         SyncLock _lock
@@ -137,14 +183,7 @@ Partial Public Class Store
                     Dim zag = PlataZaglavlje(firma, zagId)
                     If Not CBool(ulaz("bSnimiSamoZaglavlje")) AndAlso CBool(ulaz("isNew")) Then
                         For Each p In SSRedovi(firma, "Partneri").Where(Function(x) Convert.ToString(x("P_TIP")) = "256" AndAlso (Not x.Table.Columns.Contains("P_Aktivno") OrElse IsDBNull(x("P_Aktivno")) OrElse CDec(x("P_Aktivno")) <> 0D))
-                            Dim st = stavke.NewRow()
-                            st("PLS_ID") = noviId(stavke) : st("PLZ_ID") = zagId : st("PLS_RADNIK") = p("P_SIFRA")
-                            For Each k In {"BENEFICIRANISTAZ", "BENEFICIRANISTEPEN", "KOEFPLATE", "DODATNIKOEF", "MR_GOD", "MR_KOEF", "LICNI_KOEF_ODBITKA"}
-                                If p.Table.Columns.Contains("P_" & k) AndAlso Not IsDBNull(p("P_" & k)) Then st("PLS_" & k) = Math.Abs(CDec(p("P_" & k)))
-                            Next
-                            PlataStope(st, zag)
-                            st("PLS_VRSTAISPLATE") = CShort(SSIznos(zag, "PLZ_VrstaIsplate")) : st("PLS_DATUM_VRIJEME") = Date.Now
-                            stavke.Rows.Add(st)
+                            NovaStavkaPlate(stavke, zagId, p, zag, noviId(stavke))
                         Next
                     ElseIf Not CBool(ulaz("bSnimiSamoZaglavlje")) AndAlso CBool(ulaz("bPuniPreracun")) Then
                         For Each st In stavke.Select("PLZ_ID = " & zagId)
@@ -232,6 +271,18 @@ Partial Public Class Store
                         End If
                     Next
                     preracunajSve(zagId)
+                    Return gotovo
+                Case "DodajRadnikeObracunu"
+                    ' The workers sent (xNizRadnika: their codes comma-joined, encrypted) who have no line in the payroll get
+                    ' one, as a new payroll's workers do; a code of no kept worker is named in the answer and nothing is added.
+                    Dim zagId = CInt(ulaz("uZagID"))
+                    Dim zag = PlataZaglavlje(firma, zagId)
+                    Dim sifre = Desifrirano(ulaz("xNizRadnika")).Split(","c).Select(Function(x) x.Trim().Trim("'"c)).Where(Function(x) x <> "").ToList()
+                    Dim nepoznati = sifre.Where(Function(x) PlataRadnik(firma, x) Is Nothing).ToList()
+                    If zag Is Nothing OrElse sifre.Count = 0 OrElse nepoznati.Count > 0 Then Return New Dictionary(Of String, Object) From {{"", False}, {"sMessage", If(zag Is Nothing OrElse sifre.Count = 0, "Nema obracuna ili radnika.", "Nepoznat radnik: " & String.Join(", ", nepoznati))}}
+                    For Each sifra In sifre.Where(Function(x) stavke.Select("PLZ_ID = " & zagId & " AND PLS_RADNIK = '" & x.Replace("'", "''") & "'").Length = 0)
+                        NovaStavkaPlate(stavke, zagId, PlataRadnik(firma, sifra), zag, noviId(stavke))
+                    Next
                     Return gotovo
                 Case "AzurirajDatumIsplate"
                     Dim zag = PlataZaglavlje(firma, CInt(ulaz("ZagID")))

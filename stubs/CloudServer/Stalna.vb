@@ -150,11 +150,13 @@ Partial Public Class Store
                 Case "KarticeIzvjestajBrziByte"
                     ' The assets' cards (report KarticeStalna; the ledger's cards are Knjiga.vb's): each asset's posted lines up
                     ' to the period's end by order date, those before it in one opening row (ID 0). The chosen assets come
-                    ' encrypted: the stand-in decodes nothing and gives all.
+                    ' encrypted (nizPartnera, the codes typed, comma- or semicolon-separated, quoted or not): only theirs, all when none.
                     If Convert.ToString(ulaz("nazivIzvjestaja")) <> "KarticeStalna" Then Return Nothing
                     Dim od = CDate(ulaz("OdDatuma")).Date, doDat = CDate(ulaz("DoDatuma")).Date
+                    Dim izabrana = Desifrirano(ulaz("nizPartnera")).Split(","c, ";"c).Select(Function(x) x.Trim().Trim("'"c)).Where(Function(x) x <> "").ToList()
                     Dim t = NovaKartica()
-                    For Each r In linije.Rows.Cast(Of DataRow)().Where(Function(x) True.Equals(x("SSM_KNJIZENO")) AndAlso CDate(x("SSM_DATNALOG")).Date <= doDat AndAlso (Not CBool(ulaz("SamoTekuciPeriod")) OrElse CDate(x("SSM_DATNALOG")).Date >= od)).OrderBy(Function(x) CDate(x("SSM_DATNALOG")))
+                    For Each r In linije.Rows.Cast(Of DataRow)().Where(Function(x) True.Equals(x("SSM_KNJIZENO")) AndAlso CDate(x("SSM_DATNALOG")).Date <= doDat AndAlso (Not CBool(ulaz("SamoTekuciPeriod")) OrElse CDate(x("SSM_DATNALOG")).Date >= od) AndAlso
+                                                                          (izabrana.Count = 0 OrElse izabrana.Contains(Convert.ToString(x("SSM_SIFRA"))))).OrderBy(Function(x) CDate(x("SSM_DATNALOG")))
                         Dim sifra = Convert.ToString(r("SSM_SIFRA"))
                         Dim s = sredstva.FirstOrDefault(Function(x) Convert.ToString(x("SS_SIFRA")) = sifra)
                         Dim naziv = sifra & " - " & If(s Is Nothing, "", Convert.ToString(s("SS_NAZIV")))
@@ -187,14 +189,15 @@ Partial Public Class Store
                     Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
                 Case "PopulateGridPlociceSQL", "StalnaPlocice"
                     ' The assets' tiles: each asset with its group's and unit's names (the tiles' print: F1 code, F2 name, F3 group,
-                    ' F4 unit, NAPOMENA the note). The print's list of codes comes encrypted: it is not read, all assets are given.
+                    ' F4 unit, NAPOMENA the note). The print's list of codes comes encrypted (xNiz "'100','101'"): only those, all when empty.
                     Dim ploce = op.Name = "StalnaPlocice"
+                    Dim izabrane = If(ploce, SifreIzListe(ulaz("xNiz")), New List(Of String))
                     Dim t As New DataTable(If(ploce, "DTFIELED5", "Plocice"))
                     For Each k In If(ploce, {"F1", "F2", "F3", "F4", "F5", "NAPOMENA"}, {"SS_SIFRA", "SS_NAZIV", "SS_DATUMNAB", "SS_NOMGRUPA", "NG_NAZIV", "OBRJED", "SS_TEXT"})
                         t.Columns.Add(k, If(k = "SS_DATUMNAB", GetType(Date), GetType(String)))
                     Next
                     Dim jedinice = SSRedovi(firma, "ObrJed")
-                    For Each s In sredstva
+                    For Each s In sredstva.Where(Function(x) izabrane.Count = 0 OrElse izabrane.Contains(Convert.ToString(x("SS_SIFRA"))))
                         Dim g = grupa(Convert.ToString(s("SS_SIFRA")))
                         Dim oj = jedinice.FirstOrDefault(Function(j) Convert.ToString(j("OJ_ID")) = Convert.ToString(s("SS_OBRJED")))
                         Dim ng = If(g Is Nothing, DBNull.Value, g("NG_NAZIV")), ojNaziv = If(oj Is Nothing, DBNull.Value, oj("OJ_NAZIV"))

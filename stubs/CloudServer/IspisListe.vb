@@ -1,0 +1,55 @@
+' Stand-in cloud server: the prints of a goods document's lines whose sort the program sends encrypted (its
+' key & EncryptString(sort, key), read with Store.Desifrirano): the labels of a document (CloudRM PrintReports, the
+' labels' reports and the other documents' prints that read it; CloudRMServisi PrintLabele, the Zebra labels) and the
+' levelling's print (CloudRM Report_Nivelacija). One row a kept line of the header sent (tblRMSta RMZ_ID), in table
+' RobnoTablica, with its header's RMZ_ columns and its article's ART_ columns, in the order the sort names: the
+' SQL sort the screens make ("dbo.tblArtikli.ART_NAZIV DESC,dbo.tblRMSta.RMS_ID ASC"), each part by the column after
+' its last dot; a column no row has is passed over, the lines' own order (RMS_ID) last.
+Partial Public Class Store
+
+    ''' <summary>The answer of PrintReports, PrintLabele or Report_Nivelacija; Nothing for any other operation.</summary>
+    Private Function IspisListe(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        Dim zagId As Object = Nothing
+        If (op.Contract = "ICloudRM" AndAlso op.Name = "PrintReports") OrElse (op.Contract = "ICloudRMServisi" AndAlso op.Name = "PrintLabele") Then
+            zagId = ulaz("RMZ_ID")
+        ElseIf op.Contract = "ICloudRM" AndAlso op.Name = "Report_Nivelacija" Then
+            zagId = ulaz("ZagID")
+        Else
+            Return Nothing
+        End If
+        Dim t As New DataTable("RobnoTablica")
+        SyncLock _lock
+            Dim robno = Kept(firma, "Robno", True)
+            Dim zag = RobnaTabela(robno, "tblRMZag"), sta = RobnaTabela(robno, "tblRMSta")
+            Dim artikli = Kept(firma, "Artikli", False)
+            Dim art = If(artikli Is Nothing OrElse artikli.Tables.Count = 0, New DataTable(), artikli.Tables(0))
+            For Each izvor In {sta, zag, art}
+                For Each c As DataColumn In izvor.Columns
+                    If Not t.Columns.Contains(c.ColumnName) Then t.Columns.Add(c.ColumnName, c.DataType)
+                Next
+            Next
+            Dim z = zag.Select("RMZ_ID = " & CInt(zagId)).FirstOrDefault()
+            For Each s In sta.Select("RMZ_ID = " & CInt(zagId), "RMS_ID")
+                Dim red = t.NewRow()
+                Dim a = art.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("ART_SIFRA")) = Convert.ToString(s("RMS_SIFRA")))
+                For Each izvor In {a, z, s}
+                    If izvor Is Nothing Then Continue For
+                    For Each c As DataColumn In izvor.Table.Columns
+                        If Not IsDBNull(izvor(c)) Then red(c.ColumnName) = izvor(c)
+                    Next
+                Next
+                t.Rows.Add(red)
+            Next
+        End SyncLock
+        Dim redoslijed = String.Join(",", Desifrirano(ulaz("xSort")).Split(","c).Select(Function(d) d.Trim().Split(" "c)).Where(Function(d) d(0) <> "").
+                                     Select(Function(d) Tuple.Create(d(0).Substring(d(0).LastIndexOf("."c) + 1), If(d.Length > 1 AndAlso d(d.Length - 1).ToUpperInvariant() = "DESC", "DESC", "ASC"))).
+                                     Where(Function(d) t.Columns.Contains(d.Item1)).Select(Function(d) d.Item1 & " " & d.Item2).Concat({"RMS_ID ASC"}))
+        Dim odgovor As New DataSet("Izvjestaji1")
+        t.DefaultView.Sort = redoslijed
+        odgovor.Tables.Add(t.DefaultView.ToTable("RobnoTablica"))
+        Dim rezultat As New Dictionary(Of String, Object) From {{"", Napravi(op.ReturnType, "Result", odgovor, VrstaOperacije.Citanje, Nothing)}}
+        If op.Params.Any(Function(p) p.IsByRef) Then rezultat("sMessage") = ""
+        Return rezultat
+    End Function
+
+End Class
