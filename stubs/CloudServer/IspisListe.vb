@@ -38,6 +38,10 @@ Partial Public Class Store
                         If Not IsDBNull(izvor(c)) Then red(c.ColumnName) = izvor(c)
                     Next
                 Next
+                ' A line's amount not given is 0, as the reports read it (CDec of RMS_VPC, RMS_MPC).
+                For Each c As DataColumn In sta.Columns
+                    If c.DataType Is GetType(Decimal) AndAlso IsDBNull(red(c.ColumnName)) Then red(c.ColumnName) = 0D
+                Next
                 t.Rows.Add(red)
             Next
         End SyncLock

@@ -1,3 +1,4 @@
+Imports System.IO
 Imports System.Windows.Forms
 Imports LineWin
 
@@ -7,7 +8,7 @@ Imports LineWin
 Public Class JobsListeRMTests
     Implements IDisposable
 
-    Private ReadOnly server As CloudServer.Server
+    Private server As CloudServer.Server
 
     Public Sub New()
         Prijavi()
@@ -100,6 +101,96 @@ Public Class JobsListeRMTests
             Next
             u.Close()
         End Using
+    End Sub
+
+    ''' <summary>The stand-in restarted with wholesale warehouse 1, the user's right on it and the articles A1 Mlijeko, A2 Hljeb,
+    ''' A3 Sok with their prices there (the program has no screen for them), read into the program's caches.</summary>
+    Private Sub Skladiste()
+        server.Stop()
+        Dim folder = Path.Combine(Path.GetTempPath(), "JobsListeRM_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Dim pisi = Sub(porodica As String, tabela As String, kolone As String(), redovi As Object()())
+                       Dim ds As New DataSet(porodica)
+                       Dim t = ds.Tables.Add(tabela)
+                       For Each k In kolone
+                           t.Columns.Add(k)
+                       Next
+                       For Each r In redovi
+                           t.Rows.Add(r)
+                       Next
+                       ds.WriteXml(Path.Combine(folder, porodica & ".xml"), XmlWriteMode.IgnoreSchema)
+                   End Sub
+        Dim artikli = {({"A1", "Mlijeko"}), ({"A2", "Hljeb"}), ({"A3", "Sok"})}
+        pisi("Sklad", "tblSklad", {"SKL_ID", "SKL_NAZIV", "SKL_VRSTA_SKLADISTA", "SKL_AKTIVNO", "SKH_OBRJED"}, {New Object() {1, "Veleprodaja centar", 1, 1, "1"}})
+        pisi("SkladUserRights", "tblSkladUserRights", {"SUR_ID", "SUR_USERID", "SUR_SKLADISTE", "SUR_VRSTAPRAVA"}, {New Object() {1, GetUser.UserID, 1, 4}})
+        pisi("Artikli", "tblArtikli", {"ART_SIFRA", "ART_NAZIV", "ART_JM", "ART_GRUPA", "ART_TARIFA", "ART_VRSTA", "ART_AKTIVNO"}, artikli.Select(Function(a) New Object() {a(0), a(1), "kom", "1", "E", "346", "true"}).ToArray())
+        pisi("SkladCijene_Stream", "tblSkladCijene", {"SKC_SKLADISTE", "SKC_SIFRA", "SKC_NC", "SKC_CIJENABEZ", "SKC_CIJENASA", "SKC_AKTIVNO", "SKC_WEB_IDE", "SKC_MINMARZA"},
+             artikli.Select(Function(a) New Object() {1, a(0), "1.00", "1.71", "2.00", "true", "true", "0"}).ToArray())
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, folder, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+        classSklad.QueueSklad(1)
+        classSklad.QueueSkladUserRights(1)
+        classArtikal.QueueArtikli(1)
+        classCjenovnik.QueueSkladCijene_Stream(1)
+        SacekajDok(Function() classCjenovnik.cacheSkladCijene IsNot Nothing AndAlso classCjenovnik.cacheSkladCijene.Columns.Contains("SKC_WEB_IDE") AndAlso classCjenovnik.cacheSkladCijene.Select("SKC_WEB_IDE = true").Length = 3)
+    End Sub
+
+    ' A levelling of warehouse 1 (VP Nivelacija -> NivelacijaForm) made by the server for A1, A2, A3, its lines sorted by code
+    ' descending: its print (RMNivelacijaReport) lists them in that sort, A3 first; its labels (btnPrintLabele ->
+    ' RMLabeleUpitnaForm, layout RMLabeleReport) list the three articles.
+    <Fact>
+    Public Sub LevellingPrintFollowsTheSortSentAndItsLabelsListItsLines()
+        GL_ROBNO = 1
+        Try
+            Skladiste()
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim n = Otvori(Of NivelacijaForm)(f, f.rpVP, f.btnVPNivlecijaRS)
+                JobsStalnaTests.Ucitaj(n)
+                Assert.True(SacekajDok(Function() n.GCZag.DataSource IsNot Nothing))
+                Dim napravljen = False
+                Using t As New Timer With {.Interval = 100}
+                    AddHandler t.Tick, Sub()
+                                           Dim d = Application.OpenForms.OfType(Of NivelacijaServisiForm)().FirstOrDefault()
+                                           If d Is Nothing OrElse napravljen Then Exit Sub
+                                           napravljen = True
+                                           d.cboVrsta.SelectedIndex = 2
+                                           d.memSifre.Text = "A1,A2,A3"
+                                           Klik(d.btnKreiraj)
+                                       End Sub
+                    t.Start()
+                    Klik(n.btnNovoZaglavlje)
+                    t.Stop()
+                End Using
+                Assert.True(SacekajDok(Function() n.GVSta.RowCount = 3))
+                n.colRMS_SIFRA.SortOrder = DevExpress.Data.ColumnSortOrder.Descending
+                Dim tekst = JobsBezMenija2Tests.TekstPregleda(Sub() Klik(n.btnPrint))
+                Assert.True(tekst.IndexOf("Sok") >= 0 AndAlso tekst.IndexOf("Sok") < tekst.IndexOf("Hljeb") AndAlso tekst.IndexOf("Hljeb") < tekst.IndexOf("Mlijeko"), tekst)
+                Dim etikete = JobsBezMenija2Tests.TekstPregleda(Sub()
+                                                                    Using t As New Timer With {.Interval = 100}
+                                                                        AddHandler t.Tick, Sub()
+                                                                                               Dim d = Application.OpenForms.OfType(Of RMLabeleUpitnaForm)().FirstOrDefault()
+                                                                                               If d Is Nothing Then Exit Sub
+                                                                                               t.Stop()
+                                                                                               Try
+                                                                                                   d.rgLabele.SelectedIndex = 2
+                                                                                                   Klik(d.btnPrint)
+                                                                                               Finally
+                                                                                                   d.Close()
+                                                                                               End Try
+                                                                                           End Sub
+                                                                        t.Start()
+                                                                        JobsStalnaTests.KlikStavke(n.btnPrintLabele)
+                                                                    End Using
+                                                                End Sub)
+                For Each naziv In {"Mlijeko", "Hljeb", "Sok"}
+                    Assert.Contains(naziv, etikete)
+                Next
+                ZatvoriPoruke(Sub() n.Close())
+            End Using
+        Finally
+            GL_ROBNO = 0
+        End Try
     End Sub
 
 End Class
