@@ -12,6 +12,8 @@
 ' the statistics' saved pivot definitions (CloudCommon Statistika_*) are kept by name and module; the attendance's entries
 ' (Evidencija_*) are kept as sent and listed by period, department and worker; the daily fill-in tops each worker's day
 ' up to the hours sent, and the new time sheet (TimeSheet_Novi) gives them by worker and day in the time sheet's columns.
+' The chosen workers sent encrypted are added to a payroll (DodajRadnikeObracunu), and the contracts for work chosen give
+' their RS specification (UgovoriOD_SpecifikacijaRS_DL2/DL3_Izvjestaj), both read with Store.Desifrirano.
 Partial Public Class Store
 
     Private Shared ReadOnly PlaceOperacije As String() = {"SnimiObracun", "PopulateGridSta", "LoadSta", "SnimiStavku", "BrisiStavku", "BrisiMultiStavke", "BrisiObracun",
