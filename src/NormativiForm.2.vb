@@ -33,9 +33,10 @@ Partial Public Class NormativiForm
         ' Učitavanje form load događaja !!!!
         isLoading = True
         ' Captions are set before the background load starts, so they are in place before data
-        ' arrives.
+        ' arrives. The load starts once the screen's window is made (BeginInvoke): under Mono, Load runs while it is
+        ' being made, and the load's Invoke then ran its answer on the loading thread, beside this one, on the same grid.
         Resursi()
-        PopulateGridZagPrekoKlaseAsync()
+        BeginInvoke(New MethodInvoker(AddressOf PopulateGridZagPrekoKlaseAsync))
         PopulateMRURadnoMjesto()
     End Sub
 
