@@ -65,7 +65,6 @@ Namespace DevExpress.XtraReports.UI
             Dim rh = R.Bands.OfType(Of ReportHeaderBand).FirstOrDefault()
             reportHeaderOnFirstPage = rh IsNot Nothing AndAlso rh.Visible
             Dim rows = TopRows()
-            NewPage()
             PrintLevel(R, rows)
             EndPage()
             NumberRuns()
@@ -128,6 +127,11 @@ Namespace DevExpress.XtraReports.UI
 
         ''' <summary>Rows of a detail report: the master row's child rows through the relation its data member names, or its own table.</summary>
         Private Function DetailRows(dr As DetailReportBand, master As Level) As List(Of Object)
+            ' with neither data source nor data member it prints once per master row, with that row's values
+            If dr.DataSource Is Nothing AndAlso String.IsNullOrEmpty(dr.DataMember) Then
+                If master.Index < 0 OrElse master.Index >= master.Rows.Count Then Return New List(Of Object)
+                Return New List(Of Object) From {master.Rows(master.Index)}
+            End If
             Dim src = dr.DataSource
             If src Is Nothing Then src = levels.Select(Function(l) l.Owner.DataSource).LastOrDefault(Function(s) s IsNot Nothing)
             If TypeOf src Is BindingSource Then src = CType(src, BindingSource).DataSource
@@ -204,8 +208,11 @@ Namespace DevExpress.XtraReports.UI
             If detail IsNot Nothing Then sortFields.AddRange(detail.SortFields)
             lvl.Rows = SortRows(rows, sortFields)
             levels.Add(lvl)
-            PrintBand(owner.Bands.OfType(Of ReportHeaderBand).FirstOrDefault())
             Dim n = lvl.Rows.Count
+            ' the report header and the first page header print with the first row's values
+            If n > 0 Then lvl.Index = 0
+            If owner Is R Then NewPage()
+            PrintBand(owner.Bands.OfType(Of ReportHeaderBand).FirstOrDefault())
             For i = 0 To n - 1
                 lvl.Index = i
                 Dim changeAt = -1
@@ -338,6 +345,10 @@ Namespace DevExpress.XtraReports.UI
         ''' <summary>Prints a band where the page has got to, starting a new page when it does not fit or its page break asks.</summary>
         Private Sub PrintBand(b As Band, Optional lastEntry As Boolean = False, Optional atBottom As Boolean = False)
             If b Is Nothing OrElse Not b.Visible Then Return
+            ' the band's own BeforePrint may read its summaries' GetResult()
+            For Each c In b.Controls
+                EvaluateSummaries(c, b)
+            Next
             If Not b.OnBeforePrint() OrElse Not b.Visible Then Return
             Dim count As Integer = 0
             entries.TryGetValue(b, count)
@@ -536,10 +547,47 @@ Namespace DevExpress.XtraReports.UI
                 label.Summary.LastResult = Summarize(label, band, label.Summary.Running, SummaryFunc.Custom, "")
                 c.Text = Format(label.Summary.LastResult, label.Summary.FormatString, nullText)
             End If
+            ' with no field to sum, a record number or running sum numbers the rows
+            If label IsNot Nothing AndAlso label.Summary.Running <> SummaryRunning.None AndAlso c.DataBindings.Count = 0 AndAlso c.ExpressionBindings.Count = 0 AndAlso (label.Summary.Func = SummaryFunc.RecordNumber OrElse label.Summary.Func = SummaryFunc.RunningSum) Then
+                label.Summary.LastResult = Summarize(label, band, label.Summary.Running, SummaryFunc.RecordNumber, "")
+                c.Text = Format(label.Summary.LastResult, label.Summary.FormatString, nullText)
+            End If
             For Each child In c.Controls
                 Evaluate(child, band)
             Next
         End Sub
+
+        Private Sub EvaluateSummaries(c As XRControl, band As Band)
+            Dim label = TryCast(c, XRLabel)
+            If label IsNot Nothing AndAlso (label.Summary.Running <> SummaryRunning.None OrElse label.ExpressionBindings.Any(Function(e) e.Expression.TrimStart().StartsWith("sum"))) Then
+                Evaluate(c, band)
+                Return
+            End If
+            For Each child In c.Controls
+                EvaluateSummaries(child, band)
+            Next
+        End Sub
+
+        ''' <summary>A label's own text with each bracketed field name filled from the row being printed ([FIELD] or [FIELD!format]);
+        ''' a name that is no field of the row stays as written. Bound text is printed as it is.</summary>
+        Private Function MailMerge(c As XRControl) As String
+            Dim text = c.Text
+            If String.IsNullOrEmpty(text) OrElse Not text.Contains("[") Then Return text
+            If c.DataBindings.Any(Function(b) b.PropertyName = "Text") OrElse c.ExpressionBindings.Any(Function(e) e.PropertyName = "Text") Then Return text
+            Dim label = TryCast(c, XRLabel)
+            Dim nullText = If(label IsNot Nothing, label.NullValueText, "")
+            Return System.Text.RegularExpressions.Regex.Replace(text, "\[([^\[\]!]+)(?:!([^\[\]]*))?\]",
+                Function(m)
+                    Dim v As Object = Nothing, found = False
+                    For i = levels.Count - 1 To 0 Step -1
+                        If levels(i).TryGet(m.Groups(1).Value.Trim(), v) Then found = True : Exit For
+                    Next
+                    If Not found Then Return m.Value
+                    Dim fs = m.Groups(2).Value
+                    If fs <> "" AndAlso Not fs.Contains("{") Then fs = "{0:" & fs & "}"
+                    Return Format(v, fs, nullText)
+                End Function)
+        End Function
 
         Private Shared Function ToImage(v As Object) As Image
             If TypeOf v Is Image Then Return CType(v, Image)
@@ -603,6 +651,8 @@ Namespace DevExpress.XtraReports.UI
             If TypeOf band Is GroupFooterBand Then group = lvl.GroupStart.Keys.FirstOrDefault(Function(g) g.Level = CType(band, GroupFooterBand).Level AndAlso g.Parent Is owner)
             Dim lvlOwner = lvl.Owner
             Dim inner = lvl.GroupStart.Keys.Where(Function(g) g.Parent Is lvlOwner).OrderBy(Function(g) g.Level).FirstOrDefault()
+            ' a report's total in the page header is the whole report's, as in its header
+            If TypeOf band Is PageHeaderBand AndAlso running = SummaryRunning.Report Then Return Tuple.Create(0, last)
             If TypeOf band Is PageHeaderBand OrElse TypeOf band Is PageFooterBand Then
                 cur = lvl.PageLast
                 Select Case running
@@ -746,7 +796,7 @@ Namespace DevExpress.XtraReports.UI
                         For Each cell In cells
                             Dim cw = CSng(r.Width * cell.Weight / cellWeights)
                             If Not cancelled.Contains(cell) AndAlso cell.Visible Then
-                                items.Add(TextItem(cell, cell.Text, New RectangleF(cellX, rowY, cw, rh)))
+                                items.Add(TextItem(cell, MailMerge(cell), New RectangleF(cellX, rowY, cw, rh)))
                                 For Each child In cell.Controls
                                     RenderControl(child, cellX, rowY, items)
                                 Next
@@ -763,17 +813,128 @@ Namespace DevExpress.XtraReports.UI
                     Dim it = TextItem(c, If(CType(c, XRCheckBox).Checked, "X", ""), r)
                     items.Add(it)
                 Case TypeOf c Is XRBarCode
-                    Dim bc = CType(c, XRBarCode)
-                    If bc.ShowText Then items.Add(TextItem(c, bc.Text, r)) Else items.Add(TextItem(c, "", r))
+                    BarCodeItems(CType(c, XRBarCode), r, items)
                 Case TypeOf c Is XRPageBreak
                     breakPending = True
                 Case TypeOf c Is XRPivotGrid
-                    ' a pivot table in a report is not laid out by this stand-in
+                    grow = PivotItems(CType(c, XRPivotGrid), r, items)
                 Case Else
-                    grow = AddText(c, c.Text, r, items)
+                    grow = AddText(c, MailMerge(c), r, items)
             End Select
             c.OnAfterPrint()
             Return grow
+        End Function
+
+        ''' <summary>A barcode drawn by ZXing.Net in the symbology the control names (Code 128 when none), its text below
+        ''' when ShowText; text the symbology cannot encode is printed as text.</summary>
+        Private Sub BarCodeItems(bc As XRBarCode, r As RectangleF, items As List(Of PageItem))
+            Dim format = ZXing.BarcodeFormat.CODE_128
+            Select Case True
+                Case TypeOf bc.Symbology Is DevExpress.XtraPrinting.BarCode.EAN13Generator : format = ZXing.BarcodeFormat.EAN_13
+                Case TypeOf bc.Symbology Is DevExpress.XtraPrinting.BarCode.CodabarGenerator : format = ZXing.BarcodeFormat.CODABAR
+                Case TypeOf bc.Symbology Is DevExpress.XtraPrinting.BarCode.QRCodeGenerator : format = ZXing.BarcodeFormat.QR_CODE
+            End Select
+            Dim text = If(bc.Text, "").Trim()
+            Dim bars As Bitmap = Nothing
+            ' EAN-13 takes twelve digits and adds its check digit (a thirteenth is worked out again)
+            Dim tries = If(format = ZXing.BarcodeFormat.EAN_13 AndAlso text.Length = 13, {text, text.Substring(0, 12)}, {text})
+            If format = ZXing.BarcodeFormat.CODABAR AndAlso text <> "" AndAlso Not "ABCD".Contains(Char.ToUpperInvariant(text(0))) Then tries = {"A" & text & "B"}
+            For Each t In tries
+                If t = "" Then Exit For
+                Try
+                    Dim writer As New ZXing.BarcodeWriter With {.Format = format,
+                        .Options = New ZXing.Common.EncodingOptions With {.PureBarcode = True, .Margin = If(format = ZXing.BarcodeFormat.QR_CODE, 1, 0), .Height = If(format = ZXing.BarcodeFormat.QR_CODE, 0, 50)}}
+                    bars = writer.Write(t)
+                    Exit For
+                Catch ex As Exception
+                End Try
+            Next
+            If bars Is Nothing Then
+                items.Add(TextItem(bc, text, r))
+                Return
+            End If
+            ' the text line below the bars, as high as the control's font (report units)
+            Dim textH As Single = 0
+            If bc.ShowText Then textH = Math.Min(r.Height / 2, bc.Font.SizeInPoints * 1.2! / k)
+            Dim img = TextItem(bc, "", New RectangleF(r.X, r.Y, r.Width, r.Height - textH))
+            img.Kind = ItemKind.Image : img.Image = bars
+            img.Sizing = If(format = ZXing.BarcodeFormat.QR_CODE, ImageSizeMode.ZoomImage, ImageSizeMode.StretchImage)
+            items.Add(img)
+            If textH > 0 Then
+                Dim t = TextItem(bc, text, New RectangleF(r.X, r.Bottom - textH, r.Width, textH))
+                t.Alignment = TextAlignment.TopCenter : t.Borders = BorderSide.None
+                items.Add(t)
+            End If
+        End Sub
+
+        ''' <summary>A pivot table of the rows of its data member: a line per combination of the row fields' values, a column per
+        ''' column field value and data field, each cell the sum of its rows, grand totals last. Returns how much it grew.</summary>
+        Private Function PivotItems(pg As XRPivotGrid, r As RectangleF, items As List(Of PageItem)) As Single
+            Dim src As Object = Nothing
+            Dim ctl As XRControl = pg
+            While ctl IsNot Nothing AndAlso src Is Nothing
+                If TypeOf ctl Is XtraReportBase Then src = CType(ctl, XtraReportBase).DataSource
+                ctl = ctl.Parent
+            End While
+            Dim table = DataAccess.ToTable(src, pg.DataMember)
+            If table Is Nothing Then Return 0
+            Dim rows = RowsOf(table, "")
+            Dim byArea = Function(a As DevExpress.XtraPivotGrid.PivotArea) pg.Fields.Where(Function(f) f.Area = a AndAlso table.Columns.Contains(f.FieldName)).OrderBy(Function(f) f.AreaIndex).Select(Function(f) f.FieldName).ToList()
+            Dim rowF = byArea(DevExpress.XtraPivotGrid.PivotArea.RowArea), colF = byArea(DevExpress.XtraPivotGrid.PivotArea.ColumnArea), dataF = byArea(DevExpress.XtraPivotGrid.PivotArea.DataArea)
+            Dim keyOf = Function(row As Object, fs As List(Of String)) String.Join(ChrW(1), fs.Select(Function(f)
+                                                                                                           Dim v As Object = Nothing
+                                                                                                           TryGetValue(row, f, v)
+                                                                                                           Return DataAccess.Display(v)
+                                                                                                       End Function))
+            Dim firstOf = Function(fs As List(Of String))
+                              Dim keys As New List(Of KeyValuePair(Of String, Object))
+                              For Each row In SortRows(rows, fs.Select(Function(f) New GroupField(f, XRColumnSortOrder.Ascending)).ToList())
+                                  Dim key = keyOf(row, fs)
+                                  If Not keys.Any(Function(x) x.Key = key) Then keys.Add(New KeyValuePair(Of String, Object)(key, row))
+                              Next
+                              Return keys.Select(Function(x) x.Key).ToList()
+                          End Function
+            Dim rowKeys = firstOf(rowF), colKeys = firstOf(colF)
+            Dim sum = Function(rk As String, ck As String, f As String)
+                          Dim total As Decimal = 0
+                          For Each row In rows
+                              If (rk Is Nothing OrElse keyOf(row, rowF) = rk) AndAlso (ck Is Nothing OrElse keyOf(row, colF) = ck) Then
+                                  Dim v As Object = Nothing
+                                  TryGetValue(row, f, v)
+                                  If v IsNot Nothing AndAlso Not TypeOf v Is DBNull Then total += Convert.ToDecimal(v)
+                              End If
+                          Next
+                          Return total.ToString("n2")
+                      End Function
+            Dim lines As New List(Of List(Of String))
+            Dim head = New List(Of String)(rowF)
+            For Each ck In colKeys
+                head.AddRange(dataF.Select(Function(f) ck.Replace(ChrW(1), " | ") & If(dataF.Count > 1, " " & f, "")))
+            Next
+            head.AddRange(dataF.Select(Function(f) "Grand Total" & If(dataF.Count > 1, " " & f, "")))
+            lines.Add(head)
+            For Each rk In rowKeys.Concat({Nothing})
+                Dim line = If(rk Is Nothing, rowF.Select(Function(f, i) If(i = 0, "Grand Total", "")).ToList(), rk.Split(ChrW(1)).ToList())
+                For Each ck In colKeys
+                    line.AddRange(dataF.Select(Function(f) sum(rk, ck, f)))
+                Next
+                line.AddRange(dataF.Select(Function(f) sum(rk, Nothing, f)))
+                lines.Add(line)
+            Next
+            Dim u = pg.Dpi / 100.0!
+            Dim lineH = 20 * u, headW = 100 * u, cellW = 80 * u
+            Dim top = r.Y
+            For Each line In lines
+                For i = 0 To line.Count - 1
+                    Dim x = r.X + If(i < rowF.Count, i * headW, rowF.Count * headW + (i - rowF.Count) * cellW)
+                    Dim it = TextItem(pg, line(i), New RectangleF(x, top, If(i < rowF.Count, headW, cellW), lineH))
+                    it.Borders = BorderSide.All : it.BorderWidth = 0.75! : it.PadLeft = 2 : it.PadRight = 2
+                    it.Alignment = If(i < rowF.Count OrElse line Is head, TextAlignment.MiddleLeft, TextAlignment.MiddleRight)
+                    items.Add(it)
+                Next
+                top += lineH
+            Next
+            Return Math.Max(0, top - r.Y - r.Height)
         End Function
 
         ''' <summary>A text item; a growing control gets the height its text needs.</summary>
