@@ -8,18 +8,31 @@ Imports LineWin
 Public Class JobsIspisTests
     Implements IDisposable
 
-    Private ReadOnly server As CloudServer.Server
+    Private server As CloudServer.Server
 
     Public Sub New()
         Prijavi()
-        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, JobsAlatiTests.Podaci(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+    End Sub
+
+    ''' <summary>Starts the stand-in server on a seed folder (each test its own).</summary>
+    Private Sub Pokreni(ByVal seed As String)
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, seed, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
         server.Start()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         JobsHotelTests.SacekajUcitavanja()
-        server.Stop()
+        If server IsNot Nothing Then server.Stop()
     End Sub
+
+    ''' <summary>The printed bands' texts, a line per band left to right (the page items of a row).</summary>
+    Private Shared Function Redovi(ByVal strane As IEnumerable) As List(Of String())
+        Dim svi = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance
+        Dim polje = Function(o As Object, ime As String) o.GetType().GetField(ime, svi).GetValue(o)
+        Dim stavke = strane.Cast(Of Object)().SelectMany(Function(s) CType(polje(s, "Items"), IEnumerable).Cast(Of Object)()).ToList()
+        Return stavke.Where(Function(i) CInt(polje(i, "RowKey")) >= 0 AndAlso polje(i, "Text") IsNot Nothing).GroupBy(Function(i) CInt(polje(i, "RowKey"))).
+            Select(Function(g) g.OrderBy(Function(i) CType(polje(i, "Bounds"), Drawing.RectangleF).X).Select(Function(i) CStr(polje(i, "Text")).Trim()).ToArray()).ToList()
+    End Function
 
     ''' <summary>The printed document as PDF: its text and how many pictures each page holds.</summary>
     Private Shared Function Pdf(ByVal ps As DevExpress.XtraPrinting.PrintingSystem, ByRef slike As Integer) As String
@@ -39,6 +52,7 @@ Public Class JobsIspisTests
     ' labels) instead of the bracketed name, and each label's barcode is drawn (a picture where the bars go).
     <Fact>
     Public Sub LabelsFillTheirBracketedFieldsAndDrawTheBarcodes()
+        Pokreni(JobsAlatiTests.Podaci())
         JobsAlatiTests.Sifre()
         Dim barkodovi = classArtikal.cacheArtikalBarkodovi
         Dim dodani As New List(Of DataRow)
@@ -77,6 +91,7 @@ Public Class JobsIspisTests
     ' BeforePrint from its totals' GetResult(): purchase value 800 and margin 200 over two invoices print 25.
     <Fact>
     Public Sub InvoiceTurnoverPrintsTheTotalMarginPercentOfItsTotals()
+        Pokreni(JobsAlatiTests.Podaci())
         Dim r As RMPrometFakturaReport = Nothing
         ZatvoriPoruke(Sub() r = New RMPrometFakturaReport(RMPrometFakturaReport.ReportName.PrometFaktura, Today, Today, "", "1", "1", "1", True, 1, 0))
         Dim t As New DataTable("PrometFakturaDT")
@@ -92,6 +107,55 @@ Public Class JobsIspisTests
         Dim tekst = Pdf(r.PrintingSystem, slike)
         Assert.Contains(FormatNumber(800, 2), tekst)
         Assert.Equal(FormatNumber(25, 0), r.lblMarzaPosT.Text)
+    End Sub
+
+    ' A tender's print (UgovoriTenderiForm print -> TenderReport) of contract T-7 with two lines, its data as the
+    ' service's DTTender: the report header shows the contract's number and date from the first row, and the row-number
+    ' column (a RecordNumber summary with no field) numbers the lines 1 and 2.
+    <Fact>
+    Public Sub TenderPrintShowsTheContractInItsHeaderAndNumbersItsLines()
+        Pokreni(JobsAlatiTests.Podaci())
+        Dim r As TenderReport = Nothing
+        ZatvoriPoruke(Sub() r = New TenderReport(1))
+        r.DS_Reports1.Tables.Clear()
+        Dim t = r.DS_Reports1.Tables.Add("DTTender")
+        For Each k In {"UG_BROJUGOVORA", "UG_DATUMUGOVORA", "UG_ANEXUGOVORA", "UG_ZAVRSETKA", "UG_NASLOV", "UG_NAPOMENA", "UGS_SIFRA", "ArtikalNaziv", "UGS_TRAZENAKOLICINA", "UGS_UGOVORENAVPC", "UGS_UGOVORENAMPC", "VPV", "MPV"}
+            t.Columns.Add(k, If(k.StartsWith("UGS_T") OrElse k.StartsWith("UGS_U") OrElse k.EndsWith("PV"), GetType(Decimal), If(k = "UG_DATUMUGOVORA", GetType(Date), GetType(String))))
+        Next
+        t.Rows.Add("T-7", New Date(2026, 3, 2), "", "", "Tender", "", "A1", "Mlijeko", 10, 1, 1.17, 10, 11.7)
+        t.Rows.Add("T-7", New Date(2026, 3, 2), "", "", "Tender", "", "A2", "Hljeb", 5, 2, 2.34, 10, 11.7)
+        r.CreateDocument()
+        Dim ispis = Redovi(r.Pages)
+        Dim tekst = String.Join("|", ispis.SelectMany(Function(x) x))
+        Assert.Contains("T-7", tekst)
+        Assert.Contains("02", tekst)
+        Assert.Equal({"1 A1", "2 A2"}, ispis.Where(Function(x) x.Contains("Mlijeko") OrElse x.Contains("Hljeb")).Select(Function(x) x(0) & " " & x(1)).ToArray())
+    End Sub
+
+    ' The material specification of an invoice's components (UCD_FaktSpecKompProizv), its data as the service's
+    ' EvidencijaMaterijala: the pivot table prints a line per material with its receipt per invoice and the totals.
+    <Fact>
+    Public Sub MaterialSpecificationPrintsItsPivotTable()
+        Pokreni(JobsAlatiTests.Podaci())
+        Dim r As UCD_FaktSpecKompProizv = Nothing
+        ZatvoriPoruke(Sub() r = New UCD_FaktSpecKompProizv(1))
+        r.RmIzvjestaji1.Tables.Clear()
+        Dim t = r.RmIzvjestaji1.Tables.Add("EvidencijaMaterijala")
+        For Each k In {"CT", "CTNAZIV", "JM", "FAKTURA"}
+            t.Columns.Add(k)
+        Next
+        t.Columns.Add("ULAZ", GetType(Decimal))
+        t.Rows.Add("M1", "Brasno", "kg", "F-1", 5)
+        t.Rows.Add("M1", "Brasno", "kg", "F-2", 3)
+        t.Rows.Add("M2", "Secer", "kg", "F-1", 2)
+        r.CreateDocument()
+        ' the pivot's cells, line by line as drawn
+        Dim svi = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance
+        Dim tekst = String.Join("|", r.Pages.SelectMany(Function(s) CType(s.GetType().GetField("Items", svi).GetValue(s), IEnumerable).Cast(Of Object)()).
+                                Select(Function(i) CStr(i.GetType().GetField("Text", svi).GetValue(i))))
+        Assert.Contains("F-1|F-2|Grand Total", tekst)
+        Assert.Contains(String.Join("|", "M1", "Brasno", "kg", FormatNumber(5, 2), FormatNumber(3, 2), FormatNumber(8, 2)), tekst)
+        Assert.Contains(String.Join("|", "Grand Total", "", "", FormatNumber(7, 2), FormatNumber(3, 2), FormatNumber(10, 2)), tekst)
     End Sub
 
 End Class
