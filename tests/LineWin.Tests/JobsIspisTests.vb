@@ -158,4 +158,57 @@ Public Class JobsIspisTests
         Assert.Contains(String.Join("|", "Grand Total", "", "", FormatNumber(7, 2), FormatNumber(3, 2), FormatNumber(10, 2)), tekst)
     End Sub
 
+    ' VP invoices (FaktureForm): an invoice of K1 with two lines, each with its own description, printed from the invoice's
+    ' print window with the descriptions asked for (chkDodatniTekst, RMFaktura's detail report of descriptions): each
+    ' line's description prints once, under its own line, and the header its number.
+    <Fact>
+    Public Sub InvoicePrintShowsEachLinesDescriptionOnce()
+        Pokreni(JobsDokumenti2Tests.Podaci())
+        JobsDokumenti2Tests.Sifre()
+        Dim staro = GL_PRO
+        GL_PRO = 1
+        Try
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim fak = Otvori(Of FaktureForm)(f, f.rpVP, f.btnVPFakture)
+                h = fak.Handle
+                JobsDokumenti2Tests.Ucitana(fak)
+                Assert.True(SacekajDok(Function() fak.GCZag.DataSource IsNot Nothing))
+                Klik(fak.btnNovoZaglavlje)
+                ZatvoriPoruke(Sub() JobsDokumenti2Tests.Unesi(fak.txtKupac, "K1"))
+                JobsDokumenti2Tests.Unesi(fak.txtKontoPar, "2110")
+                JobsDokumenti2Tests.Unesi(fak.txtObrJed, "1")
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(fak.btnSnimiZag)))
+                Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID)) > 0))
+                Dim broj = CStr(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_DOK))
+                Klik(fak.btnNovaStavka)
+                For Each s In {({"A1", 2D, 10D}), ({"A2", 3D, 5D})}
+                    Assert.True(JobsDokumenti2Tests.Unesi(fak.txtSifra, CStr(s(0))))
+                    Assert.True(SacekajDok(Function() IsNumeric(fak.lblSkladRaspolozivo.Text)))
+                    fak.ceKolicina.EditValue = s(1)
+                    JobsDokumenti2Tests.Unesi(fak.ceKolicina, CStr(s(1)))
+                    fak.ceVPC.EditValue = s(2)
+                    JobsDokumenti2Tests.Unesi(fak.ceVPC, CStr(s(2)))
+                    fak.txtDodatniOpis.Text = "Opis " & CStr(s(0))
+                    JobsDokumenti2Tests.Tekstovi(Sub() Klik(fak.btnSnimiSta))
+                Next
+                Assert.True(SacekajDok(Function() fak.GVSta.RowCount = 2 AndAlso Enumerable.Range(0, 2).All(Function(i) CInt(fak.GVSta.GetRowCellValue(i, fak.colRMS_ID)) > 0)))
+                Klik(fak.btnOtkaziSta)
+                Sacekaj(10)
+                ZatvoriPoruke(Sub() Klik(fak.btnPrint))
+                Dim p = Application.OpenForms.OfType(Of FakturePrintForm)().Single()
+                p.chkDodatniTekst.Checked = True
+                Dim tekst = JobsBezMenija2Tests.TekstPregleda(Sub() Klik(p.btnPrint))
+                p.Close()
+                ZatvoriPoruke(Sub() fak.Close())
+                Assert.Contains(broj, tekst)
+                For Each opis In {"Opis A1", "Opis A2"}
+                    Assert.Equal(1, (tekst.Length - tekst.Replace(opis, "").Length) \ opis.Length)
+                Next
+            End Using
+        Finally
+            GL_PRO = staro
+        End Try
+    End Sub
+
 End Class
