@@ -1,5 +1,5 @@
 ' Stand-in for the DevExpress namespace DevExpress.XtraPrinting.BarCode: only the types and members that LineWin uses, on Windows Forms.
-' A barcode control prints its text; the symbology only names the code.
+' The symbology names the code that ZXing.Net draws (ReportLayout.BarCodeItems).
 Namespace DevExpress.XtraPrinting.BarCode
 
     Public MustInherit Class BarCodeGeneratorBase

@@ -1,6 +1,7 @@
 ' Stand-in for the DevExpress report engine: lays an XtraReport out on pages from its own bands, controls and data.
 ' Report header once, page header/footer on every page, group headers/footers where group field values change,
-' a detail band per row of the data member, detail reports per master row, summaries, page numbers.
+' a detail band per row of the data member, detail reports per master row, summaries, page numbers; a label's own
+' [FIELD] text filled from the row, barcodes drawn by ZXing.Net, pivot grids as a table of sums.
 Imports System.Drawing.Drawing2D
 Imports DevExpress.XtraPrinting
 
@@ -585,6 +586,7 @@ Namespace DevExpress.XtraReports.UI
                     If Not found Then Return m.Value
                     Dim fs = m.Groups(2).Value
                     If fs <> "" AndAlso Not fs.Contains("{") Then fs = "{0:" & fs & "}"
+                    If fs = "" AndAlso label IsNot Nothing Then fs = label.TextFormatString
                     Return Format(v, fs, nullText)
                 End Function)
         End Function
