@@ -2,9 +2,10 @@ Imports System.IO
 Imports System.Windows.Forms
 Imports LineWin
 
-' What the reports print where they rest on the reporting library (issue 35): a label's bracketed field names, the
-' barcodes of the labels, the report footer's own total of the turnover report. Each printed through the program's
-' report class and read from the printed page (its PDF).
+' What the reports print where they rest on the reporting library (issue 35): a label's bracketed field names and
+' barcodes, the report header's first row, a detail report of descriptions once per invoice line, a footer's margin
+' worked out from its own totals, unbound row numbers, a pivot table. Each printed through the program's screen or
+' report class and read from the printed page (its PDF or its laid-out texts).
 Public Class JobsIspisTests
     Implements IDisposable
 
