@@ -1,0 +1,215 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports LineWin
+
+' What the reports print where they rest on the reporting library (issue 35): a label's bracketed field names and
+' barcodes, the report header's first row, a detail report of descriptions once per invoice line, a footer's margin
+' worked out from its own totals, unbound row numbers, a pivot table. Each printed through the program's screen or
+' report class and read from the printed page (its PDF or its laid-out texts).
+Public Class JobsIspisTests
+    Implements IDisposable
+
+    Private server As CloudServer.Server
+
+    Public Sub New()
+        Prijavi()
+    End Sub
+
+    ''' <summary>Starts the stand-in server on a seed folder (each test its own).</summary>
+    Private Sub Pokreni(ByVal seed As String)
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, seed, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        JobsHotelTests.SacekajUcitavanja()
+        If server IsNot Nothing Then server.Stop()
+    End Sub
+
+    ''' <summary>The printed bands' texts, a line per band left to right (the page items of a row).</summary>
+    Private Shared Function Redovi(ByVal strane As IEnumerable) As List(Of String())
+        Dim svi = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance
+        Dim polje = Function(o As Object, ime As String) o.GetType().GetField(ime, svi).GetValue(o)
+        Dim stavke = strane.Cast(Of Object)().SelectMany(Function(s) CType(polje(s, "Items"), IEnumerable).Cast(Of Object)()).ToList()
+        Return stavke.Where(Function(i) CInt(polje(i, "RowKey")) >= 0 AndAlso polje(i, "Text") IsNot Nothing).GroupBy(Function(i) CInt(polje(i, "RowKey"))).
+            Select(Function(g) g.OrderBy(Function(i) CType(polje(i, "Bounds"), Drawing.RectangleF).X).Select(Function(i) CStr(polje(i, "Text")).Trim()).ToArray()).ToList()
+    End Function
+
+    ''' <summary>The printed document as PDF: its text and how many pictures each page holds.</summary>
+    Private Shared Function Pdf(ByVal ps As DevExpress.XtraPrinting.PrintingSystem, ByRef slike As Integer) As String
+        Dim fajl = Path.Combine(Path.GetTempPath(), "ispis" & Guid.NewGuid().ToString("N"))
+        ps.ExportOptions.PrintPreview.ShowOptionsBeforeExport = False
+        ps.ExportOptions.PrintPreview.DefaultFileName = fajl
+        ps.ExecCommand(DevExpress.XtraPrinting.PrintingSystemCommand.ExportPdf)
+        Using d = UglyToad.PdfPig.PdfDocument.Open(fajl & ".pdf")
+            Pdf = String.Join(" ", d.GetPages().Select(Function(s) s.Text))
+            slike = d.GetPages().Sum(Function(s) s.GetImages().Count())
+        End Using
+        File.Delete(fajl & ".pdf")
+    End Function
+
+    ' The 3x8 barcode labels (RMLabeleUpitnaForm's layout 10, RMLabeleReport3x8Bar) of a price list's articles A1 and A2,
+    ' each with the barcode the article keeps: "Ulaz: [RMZ_DOK]" prints the row's document field (blank for a price list's
+    ' labels) instead of the bracketed name, and each label's barcode is drawn (a picture where the bars go).
+    <Fact>
+    Public Sub LabelsFillTheirBracketedFieldsAndDrawTheBarcodes()
+        Pokreni(JobsAlatiTests.Podaci())
+        JobsAlatiTests.Sifre()
+        Dim barkodovi = classArtikal.cacheArtikalBarkodovi
+        Dim dodani As New List(Of DataRow)
+        ' the articles' barcodes as the start's code list holds them
+        For Each k In {"ART_SIFRA", "ART_BARKOD", "ART_MULTIPLIKATOR"}
+            If Not barkodovi.Columns.Contains(k) Then barkodovi.Columns.Add(k, If(k = "ART_MULTIPLIKATOR", GetType(Integer), GetType(String)))
+        Next
+        For Each a In {({"A1", "3870000000012"}), ({"A2", "3870000000029"})}
+            Dim r = barkodovi.NewRow()
+            r("ART_SIFRA") = a(0) : r("ART_BARKOD") = a(1) : r("ART_MULTIPLIKATOR") = 1
+            barkodovi.Rows.Add(r)
+            dodani.Add(r)
+        Next
+        Try
+            Dim dt As New DataTable
+            dt.Columns.Add("SKC_SIFRA") : dt.Columns.Add("PLU", GetType(Integer)) : dt.Columns.Add("KOL", GetType(Integer))
+            dt.Rows.Add("A1", 0, 1) : dt.Rows.Add("A2", 0, 1)
+            Dim r2 As New RMLabeleReport3x8Bar(0, 1, "", False, False, dt, 1S)
+            r2.CreateDocument()
+            Dim slike As Integer
+            Dim tekst = Pdf(r2.PrintingSystem, slike)
+            Assert.Contains("Mlijeko", tekst)
+            Assert.Contains("Hljeb", tekst)
+            Assert.Contains("Ulaz:", tekst)
+            Assert.DoesNotContain("[RMZ_DOK]", tekst)
+            ' the EAN-13 of each of the two labels
+            Assert.Equal(2, slike)
+        Finally
+            For Each r In dodani
+                barkodovi.Rows.Remove(r)
+            Next
+        End Try
+    End Sub
+
+    ' The turnover of invoices (RMPrometFakturaReport, FU/VP "promet faktura"): the footer's margin % is worked out in its own
+    ' BeforePrint from its totals' GetResult(): purchase value 800 and margin 200 over two invoices print 25.
+    <Fact>
+    Public Sub InvoiceTurnoverPrintsTheTotalMarginPercentOfItsTotals()
+        Pokreni(JobsAlatiTests.Podaci())
+        Dim r As RMPrometFakturaReport = Nothing
+        ZatvoriPoruke(Sub() r = New RMPrometFakturaReport(RMPrometFakturaReport.ReportName.PrometFaktura, Today, Today, "", "1", "1", "1", True, 1, 0))
+        Dim t As New DataTable("PrometFakturaDT")
+        For Each k In {"RBR", "DOK", "NV", "MV", "VPV", "POREZV", "MPV", "POPUSTV", "MARZAPOS"}
+            t.Columns.Add(k, If(k = "DOK", GetType(String), GetType(Decimal)))
+        Next
+        t.Rows.Add(1, "F-1", 500, 100, 600, 0, 600, 0, 20)
+        t.Rows.Add(2, "F-2", 300, 100, 400, 0, 400, 0, 33)
+        r.DataSource = t
+        r.DataMember = "PrometFakturaDT"
+        r.CreateDocument()
+        Dim slike As Integer
+        Dim tekst = Pdf(r.PrintingSystem, slike)
+        Assert.Contains(FormatNumber(800, 2), tekst)
+        Assert.Equal(FormatNumber(25, 0), r.lblMarzaPosT.Text)
+    End Sub
+
+    ' A tender's print (UgovoriTenderiForm print -> TenderReport) of contract T-7 with two lines, its data as the
+    ' service's DTTender: the report header shows the contract's number and date from the first row, and the row-number
+    ' column (a RecordNumber summary with no field) numbers the lines 1 and 2.
+    <Fact>
+    Public Sub TenderPrintShowsTheContractInItsHeaderAndNumbersItsLines()
+        Pokreni(JobsAlatiTests.Podaci())
+        Dim r As TenderReport = Nothing
+        ZatvoriPoruke(Sub() r = New TenderReport(1))
+        r.DS_Reports1.Tables.Clear()
+        Dim t = r.DS_Reports1.Tables.Add("DTTender")
+        For Each k In {"UG_BROJUGOVORA", "UG_DATUMUGOVORA", "UG_ANEXUGOVORA", "UG_ZAVRSETKA", "UG_NASLOV", "UG_NAPOMENA", "UGS_SIFRA", "ArtikalNaziv", "UGS_TRAZENAKOLICINA", "UGS_UGOVORENAVPC", "UGS_UGOVORENAMPC", "VPV", "MPV"}
+            t.Columns.Add(k, If(k.StartsWith("UGS_T") OrElse k.StartsWith("UGS_U") OrElse k.EndsWith("PV"), GetType(Decimal), If(k = "UG_DATUMUGOVORA", GetType(Date), GetType(String))))
+        Next
+        t.Rows.Add("T-7", New Date(2026, 3, 2), "", "", "Tender", "", "A1", "Mlijeko", 10, 1, 1.17, 10, 11.7)
+        t.Rows.Add("T-7", New Date(2026, 3, 2), "", "", "Tender", "", "A2", "Hljeb", 5, 2, 2.34, 10, 11.7)
+        r.CreateDocument()
+        Dim ispis = Redovi(r.Pages)
+        Dim tekst = String.Join("|", ispis.SelectMany(Function(x) x))
+        Assert.Contains("T-7", tekst)
+        Assert.Contains("02", tekst)
+        Assert.Equal({"1 A1", "2 A2"}, ispis.Where(Function(x) x.Contains("Mlijeko") OrElse x.Contains("Hljeb")).Select(Function(x) x(0) & " " & x(1)).ToArray())
+    End Sub
+
+    ' The material specification of an invoice's components (UCD_FaktSpecKompProizv), its data as the service's
+    ' EvidencijaMaterijala: the pivot table prints a line per material with its receipt per invoice and the totals.
+    <Fact>
+    Public Sub MaterialSpecificationPrintsItsPivotTable()
+        Pokreni(JobsAlatiTests.Podaci())
+        Dim r As UCD_FaktSpecKompProizv = Nothing
+        ZatvoriPoruke(Sub() r = New UCD_FaktSpecKompProizv(1))
+        r.RmIzvjestaji1.Tables.Clear()
+        Dim t = r.RmIzvjestaji1.Tables.Add("EvidencijaMaterijala")
+        For Each k In {"CT", "CTNAZIV", "JM", "FAKTURA"}
+            t.Columns.Add(k)
+        Next
+        t.Columns.Add("ULAZ", GetType(Decimal))
+        t.Rows.Add("M1", "Brasno", "kg", "F-1", 5)
+        t.Rows.Add("M1", "Brasno", "kg", "F-2", 3)
+        t.Rows.Add("M2", "Secer", "kg", "F-1", 2)
+        r.CreateDocument()
+        ' the pivot's cells, line by line as drawn
+        Dim svi = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance
+        Dim tekst = String.Join("|", r.Pages.SelectMany(Function(s) CType(s.GetType().GetField("Items", svi).GetValue(s), IEnumerable).Cast(Of Object)()).
+                                Select(Function(i) CStr(i.GetType().GetField("Text", svi).GetValue(i))))
+        Assert.Contains("F-1|F-2|Grand Total", tekst)
+        Assert.Contains(String.Join("|", "M1", "Brasno", "kg", FormatNumber(5, 2), FormatNumber(3, 2), FormatNumber(8, 2)), tekst)
+        Assert.Contains(String.Join("|", "Grand Total", "", "", FormatNumber(7, 2), FormatNumber(3, 2), FormatNumber(10, 2)), tekst)
+    End Sub
+
+    ' VP invoices (FaktureForm): an invoice of K1 with two lines, each with its own description, printed from the invoice's
+    ' print window with the descriptions asked for (chkDodatniTekst, RMFaktura's detail report of descriptions): each
+    ' line's description prints once, under its own line, and the header its number.
+    <Fact>
+    Public Sub InvoicePrintShowsEachLinesDescriptionOnce()
+        Pokreni(JobsDokumenti2Tests.Podaci())
+        JobsDokumenti2Tests.Sifre()
+        Dim staro = GL_PRO
+        GL_PRO = 1
+        Try
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim fak = Otvori(Of FaktureForm)(f, f.rpVP, f.btnVPFakture)
+                h = fak.Handle
+                JobsDokumenti2Tests.Ucitana(fak)
+                Assert.True(SacekajDok(Function() fak.GCZag.DataSource IsNot Nothing))
+                Klik(fak.btnNovoZaglavlje)
+                ZatvoriPoruke(Sub() JobsDokumenti2Tests.Unesi(fak.txtKupac, "K1"))
+                JobsDokumenti2Tests.Unesi(fak.txtKontoPar, "2110")
+                JobsDokumenti2Tests.Unesi(fak.txtObrJed, "1")
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(fak.btnSnimiZag)))
+                Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID)) > 0))
+                Dim broj = CStr(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_DOK))
+                Klik(fak.btnNovaStavka)
+                For Each s In {({"A1", 2D, 10D}), ({"A2", 3D, 5D})}
+                    Assert.True(JobsDokumenti2Tests.Unesi(fak.txtSifra, CStr(s(0))))
+                    Assert.True(SacekajDok(Function() IsNumeric(fak.lblSkladRaspolozivo.Text)))
+                    fak.ceKolicina.EditValue = s(1)
+                    JobsDokumenti2Tests.Unesi(fak.ceKolicina, CStr(s(1)))
+                    fak.ceVPC.EditValue = s(2)
+                    JobsDokumenti2Tests.Unesi(fak.ceVPC, CStr(s(2)))
+                    fak.txtDodatniOpis.Text = "Opis " & CStr(s(0))
+                    JobsDokumenti2Tests.Tekstovi(Sub() Klik(fak.btnSnimiSta))
+                Next
+                Assert.True(SacekajDok(Function() fak.GVSta.RowCount = 2 AndAlso Enumerable.Range(0, 2).All(Function(i) CInt(fak.GVSta.GetRowCellValue(i, fak.colRMS_ID)) > 0)))
+                Klik(fak.btnOtkaziSta)
+                Sacekaj(10)
+                ZatvoriPoruke(Sub() Klik(fak.btnPrint))
+                Dim p = Application.OpenForms.OfType(Of FakturePrintForm)().Single()
+                p.chkDodatniTekst.Checked = True
+                Dim tekst = JobsBezMenija2Tests.TekstPregleda(Sub() Klik(p.btnPrint))
+                p.Close()
+                ZatvoriPoruke(Sub() fak.Close())
+                Assert.Contains(broj, tekst)
+                For Each opis In {"Opis A1", "Opis A2"}
+                    Assert.Equal(1, (tekst.Length - tekst.Replace(opis, "").Length) \ opis.Length)
+                Next
+            End Using
+        Finally
+            GL_PRO = staro
+        End Try
+    End Sub
+
+End Class
