@@ -1,0 +1,119 @@
+Imports System.IO
+
+' Stand-in cloud server: the answers of jobs that the program opens only under a licence option (the licence itself is
+' always refused here; a test grants its option).
+' The goods statistics (STATPrivate: StatistikaRMForm, CloudRM RM_Statistika): each line of the kept goods documents
+' (Roba.vb) of the invoices (kinds 2x), or of the pro-formas (3x) when asked, posted, unposted or all, of the warehouses of
+' the kind sent (-1 all), with its warehouse's, partner's, article's and group's names, quantity out, price and values.
+' The company's backup (ZENDELOR: BackUpForm, CloudDocumentManager BackUpDataBaseCheck, BackUpDataBaseXML): the check
+' has nothing against it; the backup is the company's families (its own, else the seeded ones) as one XML document kept in the document manager
+' (folder BackUp, "<company name>_<yyyyMMdd>.xml", listed as an uploaded document is).
+' The volunteers' ledger order's PelriTec variants (VolonteriForm, SolreRel VOL_FinNalog_PelriTec, _Prijenos): the first
+' is the order VOL_FinNalog makes (Stalna.vb); the transfer moves each worker's obligations of the header (the accounts
+' VZ_OB_* credited there) onto the transit account sent (PrelazniKonto) in an unposted order of its kind.
+Partial Public Class Store
+
+    ''' <summary>The answer of these jobs, or Nothing for any other operation.</summary>
+    Private Function Licencirano(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        Select Case op.Name
+            Case "RM_Statistika" : Return New Dictionary(Of String, Object) From {{"", Statistika(firma, CInt(ulaz("Knjizeno_0Ne_1Da_2Svi")), CBool(ulaz("isPredracuni")), CInt(ulaz("VS_Minus1Sva")))}, {"sMessage", ""}}
+            Case "BackUpDataBaseCheck" : Return New Dictionary(Of String, Object) From {{"", ""}}
+            Case "BackUpDataBaseXML" : Return New Dictionary(Of String, Object) From {{"", BackUp(firma, Convert.ToString(ulaz("FirmaNaziv")))}}
+            Case "VOL_FinNalog_PelriTec" : Return VolonterskiNalog(firma, ulaz)
+            Case "VOL_FinNalog_PelriTec_Prijenos" : Return PrijenosVolontera(firma, ulaz)
+        End Select
+        Return Nothing
+    End Function
+
+    Private Function Statistika(firma As String, knjizeno As Integer, predracuni As Boolean, vrstaSkladista As Integer) As DataSet
+        SyncLock _lock
+            Dim robno = Kept(firma, "Robno", True)
+            Dim poSifri = Function(porodica As String, kolona As String) Redovi(Kept(firma, porodica, False)).GroupBy(Function(r) Convert.ToString(r(kolona))).ToDictionary(Function(g) g.Key, Function(g) g.First())
+            Dim skladista = poSifri("Sklad", "SKL_ID"), partneri = poSifri("Partneri", "P_SIFRA"), artikli = poSifri("Artikli", "ART_SIFRA"), grupe = poSifri("GrupeArtikala", "AGP_ID")
+            Dim nadji = Function(d As Dictionary(Of String, DataRow), k As String) If(d.ContainsKey(k), d(k), Nothing)
+            Dim broj = Function(r As DataRow, k As String) If(r.Table.Columns.Contains(k) AndAlso Convert.ToString(r(k)) <> "", Convert.ToDecimal(r(k), Globalization.CultureInfo.InvariantCulture), 0D)
+            Dim zaglavlja = RobnaTabela(robno, "tblRMZag").Rows.Cast(Of DataRow)().ToDictionary(Function(z) Convert.ToString(z("RMZ_ID")))
+            Dim t As New DataTable("Statistika")
+            For Each k In {"SKL_ID", "SKL_NAZIV", "RMZ_VD", "RMZ_DOK", "RMZ_DATDOK", "P_SIFRA", "P_NAZIV", "ART_SIFRA", "ART_NAZIV", "AGP_NAZIV", "KOLICINA", "VPC", "VPV", "MPV", "KNJIZENO"}
+                t.Columns.Add(k, If(k = "RMZ_DATDOK", GetType(Date), If({"KOLICINA", "VPC", "VPV", "MPV"}.Contains(k), GetType(Decimal), If(k = "KNJIZENO", GetType(Boolean), GetType(String)))))
+            Next
+            For Each s As DataRow In RobnaTabela(robno, "tblRMSta").Rows
+                Dim z As DataRow = Nothing
+                If Not zaglavlja.TryGetValue(Convert.ToString(s("RMZ_ID")), z) OrElse Tekst(z, "RMZ_VD") = "" Then Continue For
+                If CInt(z("RMZ_VD")) \ 10 <> If(predracuni, 3, 2) Then Continue For
+                Dim jeKnjizeno = Tekst(z, "RMZ_KNJIZENO") <> "" AndAlso (Tekst(z, "RMZ_KNJIZENO") = "1" OrElse String.Equals(Tekst(z, "RMZ_KNJIZENO"), "true", StringComparison.OrdinalIgnoreCase))
+                If knjizeno <> 2 AndAlso jeKnjizeno <> (knjizeno = 1) Then Continue For
+                Dim skladiste = nadji(skladista, Tekst(z, "RMZ_SKLADISTE"))
+                If vrstaSkladista <> -1 AndAlso Tekst(skladiste, "SKL_VRSTA_SKLADISTA") <> CStr(vrstaSkladista) Then Continue For
+                Dim artikal = nadji(artikli, Tekst(s, "RMS_SIFRA"))
+                t.Rows.Add(Tekst(z, "RMZ_SKLADISTE"), Tekst(skladiste, "SKL_NAZIV"), Tekst(z, "RMZ_VD"), Tekst(z, "RMZ_DOK"), If(Tekst(z, "RMZ_DATDOK") = "", CObj(DBNull.Value), CDate(z("RMZ_DATDOK"))),
+                           Tekst(z, "RMZ_PARTNER"), Tekst(nadji(partneri, Tekst(z, "RMZ_PARTNER")), "P_NAZIV"), Tekst(s, "RMS_SIFRA"), Tekst(artikal, "ART_NAZIV"), Tekst(nadji(grupe, Tekst(artikal, "ART_GRUPA")), "AGP_NAZIV"),
+                           broj(s, "RMS_IZLAZ"), broj(s, "RMS_VPC"), broj(s, "RMS_IZLAZVPV"), broj(s, "RMS_IZLAZMPV"), jeKnjizeno)
+            Next
+            Dim ds As New DataSet("Statistika")
+            ds.Tables.Add(t)
+            Return ds
+        End SyncLock
+    End Function
+
+    ''' <summary>Keeps the company's families as the day's backup document; "" when done.</summary>
+    Private Function BackUp(firma As String, naziv As String) As String
+        SyncLock _lock
+            ' The families as the company reads them: its own, else what every company is seeded with.
+            Dim imena = {"", firma}.Where(Function(x) _podaci.ContainsKey(x)).SelectMany(Function(x) _podaci(x).Keys).Distinct(StringComparer.OrdinalIgnoreCase).Where(Function(x) x <> "Dokumenti").OrderBy(Function(x) x)
+            Dim sadrzaj As New Text.StringBuilder("<BackUp>")
+            For Each p In imena
+                Using w As New StringWriter()
+                    Kept(firma, p, False).WriteXml(w, XmlWriteMode.WriteSchema)
+                    sadrzaj.Append("<").Append(System.Xml.XmlConvert.EncodeLocalName(p)).Append(">").Append(Security.SecurityElement.Escape(w.ToString())).Append("</").Append(System.Xml.XmlConvert.EncodeLocalName(p)).Append(">")
+                End Using
+            Next
+            Dim bajtovi = Text.Encoding.UTF8.GetBytes(sadrzaj.Append("</BackUp>").ToString())
+            Dim ime = naziv & "_" & Date.Today.ToString("yyyyMMdd")
+            _dokumenti(firma & "|BackUp/" & ime & ".xml") = bajtovi
+            ' Listed as the document manager lists an upload (Alati.vb).
+            Dim dokumenti = Kept(firma, "Dokumenti", True)
+            If dokumenti.Tables.Count = 0 Then
+                Dim n = dokumenti.Tables.Add("tblDokumenti")
+                n.Columns.Add("ID", GetType(Integer)) : n.Columns.Add("Folder") : n.Columns.Add("Naziv") : n.Columns.Add("Ekstenzija") : n.Columns.Add("Opis") : n.Columns.Add("Velicina", GetType(Decimal))
+            End If
+            Dim t = dokumenti.Tables(0)
+            For Each r In t.Select("Folder = 'BackUp' AND Naziv = '" & ime.Replace("'", "''") & "'")
+                t.Rows.Remove(r)
+            Next
+            t.Rows.Add(NajveciId(dokumenti) + 1, "BackUp", ime, ".xml", "BackUp", bajtovi.Length)
+            Return ""
+        End SyncLock
+    End Function
+
+    Private Function PrijenosVolontera(firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        SyncLock _lock
+            Dim zagId = Convert.ToString(ulaz("ZagID"))
+            Dim zag = SSRedovi(firma, "VOLZag").FirstOrDefault(Function(x) Convert.ToString(x("VZ_ID")) = zagId)
+            Dim stavke = SSRedovi(firma, "VOLSta").Where(Function(x) Convert.ToString(x("VZ_ID")) = zagId).ToList()
+            If zag Is Nothing OrElse stavke.Count = 0 Then Return New Dictionary(Of String, Object) From {{"sMessage", "ERROR: no items of the volunteers' calculation " & zagId}}
+            Dim gk = Kept(firma, "GKStavke", True).Tables(0)
+            Dim vn = Convert.ToString(ulaz("VN")), datum = CDate(ulaz("Datnalog")).Date, prelazni = Convert.ToString(ulaz("PrelazniKonto"))
+            Dim nalog = (gk.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("GKM_VN")) = vn AndAlso Not IsDBNull(x("GKM_DATNALOG")) AndAlso CDate(x("GKM_DATNALOG")).Year = datum.Year).Select(Function(x) CInt(Val(x("GKM_NALOG")))).DefaultIfEmpty(0).Max() + 1).ToString("000000")
+            Dim id = gk.Rows.Cast(Of DataRow)().Select(Function(x) SSIznos(x, "GKM_ID")).DefaultIfEmpty(0D).Max()
+            For Each st In stavke
+                For Each vrsta In {({"VS_PIO_IZNOS", "PIO"}), ({"VS_NEZ_IZNOS", "NEZ"}), ({"VS_TO_IZNOS", "TO"}), ({"VS_PR_IZNOS", "PR"})}
+                    Dim iznos = SSIznos(st, vrsta(0))
+                    If iznos = 0 Then Continue For
+                    Dim obaveza = Convert.ToString(zag("VZ_OB_" & vrsta(1)))
+                    For Each strana In {Tuple.Create(obaveza, prelazni, iznos, 0D), Tuple.Create(prelazni, obaveza, 0D, iznos)}
+                        id += 1
+                        Dim l = gk.NewRow()
+                        l("GKM_ID") = id : l("GKM_VN") = vn : l("GKM_NALOG") = nalog : l("GKM_DATNALOG") = datum : l("GKM_GODINA") = datum.Year
+                        l("GKM_KONTO") = strana.Item1 : l("GKM_PROTUKONTO") = strana.Item2 : l("GKM_PARTNER") = st("VS_RADNIKID")
+                        l("GKM_OPIS") = "Volonteri " & (CInt(Val(Convert.ToString(zag("VZ_MJESEC")))) - 800) & "/" & Convert.ToString(zag("VZ_GODINA")) : l("GKM_DOK") = zagId : l("GKM_DATDOK") = datum
+                        l("GKM_DUGUJE") = strana.Item3 : l("GKM_POTRAZUJE") = strana.Item4 : l("GKM_SALDO") = strana.Item3 - strana.Item4 : l("GKM_KNJIZENO") = False
+                        gk.Rows.Add(l)
+                    Next
+                Next
+            Next
+            Return New Dictionary(Of String, Object) From {{"sMessage", ""}}
+        End SyncLock
+    End Function
+
+End Class
