@@ -6,8 +6,14 @@ Imports System.IO
 ' (Roba.vb) of the invoices (kinds 2x), or of the pro-formas (3x) when asked, posted, unposted or all, of the warehouses of
 ' the kind sent (-1 all), with its warehouse's, partner's, article's and group's names, quantity out, price and values.
 ' The company's backup (ZENDELOR: BackUpForm, CloudDocumentManager BackUpDataBaseCheck, BackUpDataBaseXML): the check
-' has nothing against it; the backup is the company's families (its own, else the seeded ones) as one XML document kept in the document manager
-' (folder BackUp, "<company name>_<yyyyMMdd>.xml", listed as an uploaded document is).
+' has nothing against it; the backup is the company's families (its own, else the seeded ones) as one XML document
+' kept in the document manager (folder BackUp, "<company name>_<yyyyMMdd>.xml", listed as an uploaded document is).
+' The calculations' customs prints (KalkulacijeForm's UCD prints, GL_PRO; CloudRMServisi2): the header's lines by their
+' articles' customs tariff (ART_CARINSKATARIFA, its name and unit from the kept CarinskeTarife): the import specification
+' (UCD_PrintUlazSpedicija, table DTSpedicija: RBR, TARIFA, NAZIV, JM, KOL in, VRIJEDNOST in at the invoice price RMS_FC;
+' no weight or origin is kept, TEZINA and ZP stay empty), the material record (Report_UCD_EvidencijaMaterijala: CT, CTNAZIV,
+' JM, ULAZ) and the discharge list (Report_UCD_RazduzniList: CT, CTNAZIV, JM and IZLAZ, what went out of the same
+' articles in the same warehouse in the kept documents dated from the header's date on).
 ' The volunteers' ledger order's PelriTec variants (VolonteriForm, SolreRel VOL_FinNalog_PelriTec, _Prijenos): the first
 ' is the order VOL_FinNalog makes (Stalna.vb); the transfer moves each worker's obligations of the header (the accounts
 ' VZ_OB_* credited there) onto the transit account sent (PrelazniKonto) in an unposted order of its kind.
@@ -21,6 +27,8 @@ Partial Public Class Store
             Case "BackUpDataBaseXML" : Return New Dictionary(Of String, Object) From {{"", BackUp(firma, Convert.ToString(ulaz("FirmaNaziv")))}}
             Case "VOL_FinNalog_PelriTec" : Return VolonterskiNalog(firma, ulaz)
             Case "VOL_FinNalog_PelriTec_Prijenos" : Return PrijenosVolontera(firma, ulaz)
+            Case "UCD_PrintUlazSpedicija" : Return New Dictionary(Of String, Object) From {{"", PoCarinskimTarifama(firma, CInt(ulaz("ZagID")), op.Name)}}
+            Case "Report_UCD_EvidencijaMaterijala", "Report_UCD_RazduzniList" : Return New Dictionary(Of String, Object) From {{"", PoCarinskimTarifama(firma, CInt(ulaz("ID")), op.Name)}, {"sMessage", ""}}
         End Select
         Return Nothing
     End Function
@@ -83,6 +91,44 @@ Partial Public Class Store
             Next
             t.Rows.Add(NajveciId(dokumenti) + 1, "BackUp", ime, ".xml", "BackUp", bajtovi.Length)
             Return ""
+        End SyncLock
+    End Function
+
+    Private Function PoCarinskimTarifama(firma As String, zagId As Integer, operacija As String) As DataSet
+        SyncLock _lock
+            Dim robno = Kept(firma, "Robno", True)
+            Dim zaglavlja = RobnaTabela(robno, "tblRMZag").Rows.Cast(Of DataRow)().ToDictionary(Function(z) Convert.ToString(z("RMZ_ID")))
+            Dim stavke = RobnaTabela(robno, "tblRMSta").Rows.Cast(Of DataRow)().Where(Function(x) zaglavlja.ContainsKey(Convert.ToString(x("RMZ_ID")))).ToList()
+            Dim zag As DataRow = Nothing
+            zaglavlja.TryGetValue(CStr(zagId), zag)
+            Dim artikli = Redovi(Kept(firma, "Artikli", False)), tarife = Redovi(Kept(firma, "CarinskeTarife", False))
+            Dim tarifa = Function(sifra As String) Tekst(artikli.FirstOrDefault(Function(a) Convert.ToString(a("ART_SIFRA")) = sifra), "ART_CARINSKATARIFA")
+            Dim ct = Function(sifra As String) tarife.FirstOrDefault(Function(x) Convert.ToString(x("CT_ID")) = sifra)
+            Dim broj = Function(r As DataRow, k As String) If(r.Table.Columns.Contains(k) AndAlso Convert.ToString(r(k)) <> "", Convert.ToDecimal(r(k), Globalization.CultureInfo.InvariantCulture), 0D)
+            Dim svoje = stavke.Where(Function(x) Convert.ToString(x("RMZ_ID")) = CStr(zagId)).ToList()
+            ' What went out of the header's articles in its warehouse from its date on (the discharge list).
+            Dim izlaz = Function(sifre As List(Of String)) stavke.Where(Function(x) sifre.Contains(Convert.ToString(x("RMS_SIFRA"))) AndAlso zag IsNot Nothing AndAlso
+                                                                    Tekst(zaglavlja(Convert.ToString(x("RMZ_ID"))), "RMZ_SKLADISTE") = Tekst(zag, "RMZ_SKLADISTE") AndAlso
+                                                                    Tekst(zaglavlja(Convert.ToString(x("RMZ_ID"))), "RMZ_DATDOK") <> "" AndAlso CDate(zaglavlja(Convert.ToString(x("RMZ_ID")))("RMZ_DATDOK")) >= CDate(zag("RMZ_DATDOK"))).Sum(Function(x) broj(x, "RMS_IZLAZ"))
+            Dim spec = operacija = "UCD_PrintUlazSpedicija"
+            Dim t As New DataTable(If(spec, "DTSpedicija", If(operacija.EndsWith("Materijala"), "EvidencijaMaterijala", "RazduzniList")))
+            For Each k In If(spec, {"RBR", "TARIFA", "NAZIV", "JM", "KOL", "VRIJEDNOST", "TEZINA", "ZP"}, If(operacija.EndsWith("Materijala"), {"CT", "CTNAZIV", "JM", "ULAZ"}, {"CT", "CTNAZIV", "JM", "IZLAZ"}))
+                t.Columns.Add(k, If(k = "RBR", GetType(Integer), If({"KOL", "VRIJEDNOST", "TEZINA", "ZP", "ULAZ", "IZLAZ"}.Contains(k), GetType(Decimal), GetType(String))))
+            Next
+            For Each g In svoje.GroupBy(Function(x) tarifa(Convert.ToString(x("RMS_SIFRA")))).OrderBy(Function(x) x.Key)
+                Dim c = ct(g.Key)
+                Dim ulazKol = g.Sum(Function(x) broj(x, "RMS_ULAZ"))
+                If spec Then
+                    t.Rows.Add(t.Rows.Count + 1, g.Key, Tekst(c, "CT_NAZIV"), Tekst(c, "CT_JM"), ulazKol, g.Sum(Function(x) broj(x, "RMS_ULAZ") * broj(x, "RMS_FC")), DBNull.Value, DBNull.Value)
+                ElseIf t.Columns.Contains("IZLAZ") Then
+                    t.Rows.Add(g.Key, Tekst(c, "CT_NAZIV"), Tekst(c, "CT_JM"), izlaz(g.Select(Function(x) Convert.ToString(x("RMS_SIFRA"))).Distinct().ToList()))
+                Else
+                    t.Rows.Add(g.Key, Tekst(c, "CT_NAZIV"), Tekst(c, "CT_JM"), ulazKol)
+                End If
+            Next
+            Dim ds As New DataSet(If(spec, "DS_UCD", "UCD"))
+            ds.Tables.Add(t)
+            Return ds
         End SyncLock
     End Function
 

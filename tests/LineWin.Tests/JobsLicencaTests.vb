@@ -9,32 +9,44 @@ Imports LineWin
 Public Class JobsLicencaTests
     Implements IDisposable
 
-    Private ReadOnly server As CloudServer.Server
+    Private server As CloudServer.Server
+    ' The warehouses, partners and articles of the goods tests (JobsUpitiTests): the server's seed.
+    Private ReadOnly folder As String
 
     Public Sub New()
         Prijavi()
-        ' The warehouses, partners and articles of the goods tests, and the goods documents the statistics read: K1's posted
-        ' wholesale invoice (A1 4 x 2, A2 10 x 1), an unposted retail one (A1 1 x 2) and a wholesale pro-forma (A2 5 x 1).
-        Dim folder = JobsUpitiTests.Podaci()
-        Dim ds As New DataSet("Robno")
-        Dim z = ds.Tables.Add("tblRMZag"), s = ds.Tables.Add("tblRMSta")
-        For Each k In {"RMZ_ID", "RMZ_VD", "RMZ_SKLADISTE", "RMZ_DOK", "RMZ_DATDOK", "RMZ_PARTNER", "RMZ_KNJIZENO"}
-            z.Columns.Add(k)
-        Next
-        For Each k In {"RMS_ID", "RMZ_ID", "RMS_SIFRA", "RMS_IZLAZ", "RMS_VPC", "RMS_IZLAZVPV"}
-            s.Columns.Add(k)
-        Next
-        Dim datum = Today.ToString("yyyy-MM-dd")
-        z.Rows.Add(1, 21, 1, "1", datum, "K1", 1) : z.Rows.Add(2, 21, 2, "2", datum, "K1", 0) : z.Rows.Add(3, 31, 1, "3", datum, "K1", 0)
-        s.Rows.Add(4, 1, "A1", 4, 2, 8) : s.Rows.Add(5, 1, "A2", 10, 1, 10) : s.Rows.Add(6, 2, "A1", 1, 2, 2) : s.Rows.Add(7, 3, "A2", 5, 1, 5)
-        ds.WriteXml(Path.Combine(folder, "Robno.xml"), XmlWriteMode.IgnoreSchema)
-        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, folder, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
-        server.Start()
+        folder = JobsUpitiTests.Podaci()
+        Pokreni()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         server.Stop()
     End Sub
+
+    ''' <summary>The stand-in server (re)started on the seed folder as it is now.</summary>
+    Private Sub Pokreni()
+        If server IsNot Nothing Then server.Stop()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, folder, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+    End Sub
+
+    ''' <summary>A family's tables in the seed folder.</summary>
+    Private Sub Pisi(ByVal porodica As String, ParamArray tabele As DataTable())
+        Dim ds As New DataSet(porodica)
+        ds.Tables.AddRange(tabele)
+        ds.WriteXml(Path.Combine(folder, porodica & ".xml"), XmlWriteMode.IgnoreSchema)
+    End Sub
+
+    Private Shared Function Tabela(ByVal ime As String, ByVal kolone As String(), ParamArray redovi As Object()()) As DataTable
+        Dim t As New DataTable(ime)
+        For Each k In kolone
+            t.Columns.Add(k)
+        Next
+        For Each r In redovi
+            t.Rows.Add(r)
+        Next
+        Return t
+    End Function
 
     ''' <summary>Runs the job with the licence option granted (as the licence server's answer would), then takes it back.</summary>
     Private Shared Sub SaLicencom(ByVal opcija As String, ByVal posao As Action)
@@ -53,6 +65,35 @@ Public Class JobsLicencaTests
         Return forma
     End Function
 
+    ''' <summary>A field as a person fills it: the text, then leaving the field (Validating, Validated).</summary>
+    Private Shared Sub Unesi(ByVal polje As Control, ByVal tekst As String)
+        polje.Text = tekst
+        Dim e As New System.ComponentModel.CancelEventArgs()
+        ZatvoriPoruke(Sub()
+                          GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(polje, New Object() {e})
+                          If Not e.Cancel Then GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(polje, New Object() {EventArgs.Empty})
+                      End Sub)
+    End Sub
+
+    ''' <summary>The rows (texts by row, left to right) of the preview the command opens; none when it opens none.</summary>
+    Private Shared Function Ispisano(ByVal komanda As Action) As List(Of String())
+        Dim prije = Application.OpenForms.Cast(Of Form)().ToList()
+        Assert.Equal(0, ZatvoriPoruke(komanda))
+        Dim p = Application.OpenForms.Cast(Of Form)().SingleOrDefault(Function(x) Not prije.Contains(x))
+        If p Is Nothing Then Return New List(Of String())
+        Dim svi = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance
+        Dim pogled = p.Controls.Cast(Of Control)().Single(Function(c) c.GetType().Name = "PagesView")
+        Dim ps = pogled.GetType().GetField("_ps", svi).GetValue(pogled)
+        Dim stavke As New List(Of Object)
+        For Each strana In CType(ps.GetType().GetProperty("Document", svi).GetValue(ps), IEnumerable)
+            stavke.AddRange(CType(strana.GetType().GetField("Items", svi).GetValue(strana), IEnumerable).Cast(Of Object)())
+        Next
+        p.Close()
+        Dim polje = Function(o As Object, ime As String) o.GetType().GetField(ime, svi).GetValue(o)
+        Return stavke.Where(Function(i) CInt(polje(i, "RowKey")) >= 0 AndAlso polje(i, "Text") IsNot Nothing).GroupBy(Function(i) CInt(polje(i, "RowKey"))).
+            Select(Function(g) g.OrderBy(Function(i) CType(polje(i, "Bounds"), Drawing.RectangleF).X).Select(Function(i) CStr(polje(i, "Text")).Trim()).ToArray()).ToList()
+    End Function
+
     Private Shared Sub Fokus(ByVal c As Control, ByVal dogadjaj As String)
         GetType(Control).GetMethod(dogadjaj, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
     End Sub
@@ -61,6 +102,13 @@ Public Class JobsLicencaTests
     ' loaded does nothing; the posted invoices give K1's two lines, all documents also the retail one, the pro-formas A2's.
     <Fact>
     Public Sub StatisticsItemsOpenTheStatisticsOfThePostedUnpostedOrProFormaLines()
+        ' K1's posted wholesale invoice (A1 4 x 2, A2 10 x 1), an unposted retail one (A1 1 x 2) and a wholesale pro-forma (A2 5 x 1).
+        Dim datum = Today.ToString("yyyy-MM-dd")
+        Pisi("Robno", Tabela("tblRMZag", {"RMZ_ID", "RMZ_VD", "RMZ_SKLADISTE", "RMZ_DOK", "RMZ_DATDOK", "RMZ_PARTNER", "RMZ_KNJIZENO"},
+                             New Object() {1, 21, 1, "1", datum, "K1", 1}, New Object() {2, 21, 2, "2", datum, "K1", 0}, New Object() {3, 31, 1, "3", datum, "K1", 0}),
+                      Tabela("tblRMSta", {"RMS_ID", "RMZ_ID", "RMS_SIFRA", "RMS_IZLAZ", "RMS_VPC", "RMS_IZLAZVPV"},
+                             New Object() {4, 1, "A1", 4, 2, 8}, New Object() {5, 1, "A2", 10, 1, 10}, New Object() {6, 2, "A1", 1, 2, 2}, New Object() {7, 3, "A2", 5, 1, 5}))
+        Pokreni()
         SaLicencom("STATPrivate",
             Sub()
                 Using f As New MainForm
@@ -184,5 +232,45 @@ Public Class JobsLicencaTests
                     o.Close()
                 End Using
             End Sub)
+    End Sub
+    ' The calculations' customs prints (VP Kalkulacije, with the PRO flag): the articles' customs tariffs A1 401, A2 1905; a
+    ' new calculation with no lines prints nothing; the receipt of A1 (10 at 1.20) and A2 (20 at 0.60) prints its import
+    ' specification, material record and discharge list (what the invoice took out: A1 4, A2 10) by tariff.
+    <Fact>
+    Public Sub CalculationsCustomsPrintsListItsLinesByCustomsTariff()
+        Pisi("Artikli", Tabela("tblArtikli", {"ART_SIFRA", "ART_NAZIV", "ART_JM", "ART_GRUPA", "ART_TARIFA", "ART_VRSTA", "ART_AKTIVNO", "ART_POS_PLUKASE", "ART_CARINSKATARIFA"},
+                               New Object() {"A1", "Mlijeko", "l", "1", "E", "346", "true", "1", "401"}, New Object() {"A2", "Hljeb", "kom", "1", "E", "346", "true", "2", "1905"}))
+        Pisi("CarinskeTarife", Tabela("tblTarifeCarina", {"CT_ID", "CT_NAZIV", "CT_JM"}, New Object() {"401", "Mlijeko i vrhnje", "l"}, New Object() {"1905", "Kruh i peciva", "kg"}))
+        Pokreni()
+        Dim staro = {GL_ROBNO, GL_PRO}
+        GL_ROBNO = 1 : GL_PRO = 1
+        Try
+            JobsUpitiTests.Ucitaj()
+            JobsUpitiTests.Dokumenti()
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim k = Ucitaj(Otvori(Of KalkulacijeForm)(f, f.rpVP, f.btnVPKalkulacije))
+                Assert.True(SacekajDok(Function() k.GVZag.RowCount = 1 AndAlso k.GVSta.RowCount = 2))
+                Dim prva = CInt(k.GVZag.GetFocusedRowCellValue(k.colRMZ_ID))
+                Klik(k.btnNovoZaglavlje)
+                Unesi(k.txtDobavljac, "D1") : Unesi(k.txtKontoPar, "4320") : Unesi(k.txtKontoUlazniPDV, "2700") : Unesi(k.txtFakturaDobav, "F-18")
+                k.txtBroj.Text = "2"
+                k.deDatumFaktura.EditValue = Today
+                k.ceNetoFaktVrijednostEUR.EditValue = 10D
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(k.btnSnimiZag)))
+                Assert.True(SacekajDok(Function() k.GVZag.RowCount = 2 AndAlso k.GVSta.RowCount = 0))
+                Assert.Empty(Ispisano(Sub() JobsStalnaTests.KlikStavke(k.btnPrintUlazSpedicija)))
+                k.GVZag.FocusedRowHandle = 1 - k.GVZag.LocateByValue(0, k.colRMZ_ID, prva)
+                k.GVZag.FocusedRowHandle = k.GVZag.LocateByValue(0, k.colRMZ_ID, prva)
+                Assert.True(SacekajDok(Function() k.GVSta.RowCount = 2))
+                Dim redovi = Function(stavka As DevExpress.XtraBars.BarItem) Ispisano(Sub() JobsStalnaTests.KlikStavke(stavka)).Where(Function(r) r.Contains("401") OrElse r.Contains("1905")).Select(Function(r) String.Join("|", r)).ToArray()
+                Assert.Equal({"1|1905|Kruh i peciva|kg|20.00|12.00||", "2|401|Mlijeko i vrhnje|l|10.00|12.00||"}, redovi(k.btnPrintUlazSpedicija))
+                Assert.Equal({"1905|Kruh i peciva|kg|20.00", "401|Mlijeko i vrhnje|l|10.00"}, redovi(k.btnPrintEvidencijaMaterijala))
+                Assert.Equal({"1905|Kruh i peciva|kg|10.00", "401|Mlijeko i vrhnje|l|4.00"}, redovi(k.btnPrintRazduzniList))
+                ZatvoriPoruke(Sub() k.Close())
+            End Using
+        Finally
+            GL_ROBNO = staro(0) : GL_PRO = staro(1)
+        End Try
     End Sub
 End Class
