@@ -45,9 +45,7 @@ Public Class JobsAlati2Tests
             Dim r = JobsAlatiTests.Pokreni(Of CRMRuteForm)(f, f.rpALATI, f.ALCRMRute)
             Assert.Equal(0, r.gvZag.RowCount)
             Dim oznaci = Sub(sifra As String)
-                             Dim red = r.GView.LocateByValue(0, r.colP_SIFRA, sifra)
-                             r.GView.SetRowCellValue(red, r.colSelect, "True")
-                             r.GView.SelectRow(red)
+                             r.GView.SelectRow(r.GView.LocateByValue(0, r.colP_SIFRA, sifra))
                          End Sub
             For Each ruta In {({"0", "1", "K2", "K1"}), ({"4", "2", "K1"})}
                 Klik(r.btnNovi)

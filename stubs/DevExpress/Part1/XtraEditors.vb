@@ -946,12 +946,27 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
+        ' A typed number is kept as the arrows keep it: whole with IsFloatValue = False, within MinValue..MaxValue;
+        ' the box shows the kept value when it loses the focus.
         Friend Overrides Function ParseText(text As String) As Object
             If text.Trim() = "" Then Return Nothing
             Dim d As Decimal
-            If Decimal.TryParse(text, NumberStyles.Any, CultureInfo.CurrentCulture, d) Then Return d
+            If Decimal.TryParse(text, NumberStyles.Any, CultureInfo.CurrentCulture, d) Then Return InRange(d)
             Return EditValue
         End Function
+
+        Private Function InRange(v As Decimal) As Decimal
+            If Not Properties.IsFloatValue Then v = Math.Round(v)
+            If Properties.MaxValue > Properties.MinValue Then v = Math.Min(Math.Max(v, Properties.MinValue), Properties.MaxValue)
+            Return v
+        End Function
+
+        ' With IsFloatValue = False the box takes no decimal separator.
+        Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
+            Dim s = e.KeyChar.ToString()
+            If Not Properties.IsFloatValue AndAlso (s = "." OrElse s = "," OrElse s = CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator) Then e.Handled = True
+            MyBase.OnKeyPress(e)
+        End Sub
 
         Friend Overrides Function DisplayText(value As Object) As String
             If value Is Nothing OrElse IsDBNull(value) Then Return ""
@@ -971,9 +986,7 @@ Namespace DevExpress.XtraEditors
 
         ' Up and Down step the value by one within MinValue..MaxValue.
         Friend Overrides Function DoSpin(up As Boolean) As Boolean
-            Dim v = Value + If(up, 1D, -1D)
-            If Properties.MaxValue > Properties.MinValue Then v = Math.Min(Math.Max(v, Properties.MinValue), Properties.MaxValue)
-            Value = v
+            Value = InRange(Value + If(up, 1D, -1D))
             SelectAll()
             Return True
         End Function

@@ -874,17 +874,24 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Sub SelectRow(rowHandle As Integer)
             Dim item = ItemAt(rowHandle)
             If item Is Nothing OrElse Not MultiSelectOn Then Return
-            If _selected.Add(KeyOf(item)) Then SelectionTouched(CollectionChangeAction.Add, rowHandle)
+            If SetItemSelected(rowHandle, True) Then SelectionTouched(CollectionChangeAction.Add, rowHandle)
         End Sub
 
         Public Sub UnselectRow(rowHandle As Integer)
             Dim item = ItemAt(rowHandle)
             If item Is Nothing Then Return
-            If _selected.Remove(KeyOf(item)) Then SelectionTouched(CollectionChangeAction.Remove, rowHandle)
+            If SetItemSelected(rowHandle, False) Then SelectionTouched(CollectionChangeAction.Remove, rowHandle)
         End Sub
 
         Public Sub ClearSelection()
-            If _selected.Count = 0 Then Return
+            If Not String.IsNullOrEmpty(SelectorField) Then
+                Dim was = GetSelectedRows().Length
+                For h = 0 To _rows.Count - 1
+                    SetItemSelected(h, False)
+                Next
+                If was = 0 Then Return
+            End If
+            If _selected.Count = 0 AndAlso String.IsNullOrEmpty(SelectorField) Then Return
             _selected.Clear()
             SelectionTouched(CollectionChangeAction.Refresh, GridControl.InvalidRowHandle)
         End Sub
@@ -892,8 +899,8 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Sub SelectAll()
             If Not MultiSelectOn Then Return
             EnsureRows()
-            For Each o In _rows
-                _selected.Add(KeyOf(o))
+            For h = 0 To _rows.Count - 1
+                SetItemSelected(h, True)
             Next
             SelectionTouched(CollectionChangeAction.Refresh, GridControl.InvalidRowHandle)
         End Sub
@@ -902,7 +909,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim item = ItemAt(rowHandle)
             If item Is Nothing Then Return False
             If Not MultiSelectOn Then Return rowHandle = _focused
-            Return _selected.Contains(KeyOf(item))
+            Return IsSelectedItem(item)
         End Function
 
         Public Function GetSelectedRows() As Integer()
@@ -912,7 +919,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             End If
             Dim result As New List(Of Integer)
             For h = 0 To _rows.Count - 1
-                If _selected.Contains(KeyOf(_rows(h))) Then result.Add(h)
+                If IsSelectedItem(_rows(h)) Then result.Add(h)
             Next
             Return result.ToArray()
         End Function
@@ -922,6 +929,29 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Return GetSelectedRows().Length
             End Get
         End Property
+
+        ' With GridView.OptionsSelection.CheckBoxSelectorField (check-box selection) a row is selected when that field
+        ' holds True: the check-box column shows it, and ticking or selecting in code sets it.
+        Friend Overridable ReadOnly Property SelectorField As String
+            Get
+                Return Nothing
+            End Get
+        End Property
+
+        Private Function IsSelectedItem(item As Object) As Boolean
+            If String.IsNullOrEmpty(SelectorField) Then Return _selected.Contains(KeyOf(item))
+            Dim v = ItemValue(item, Nothing, SelectorField), b As Boolean
+            Return v IsNot Nothing AndAlso Not TypeOf v Is DBNull AndAlso Boolean.TryParse(v.ToString(), b) AndAlso b
+        End Function
+
+        ' Selects or unselects a row; True when that changed it.
+        Private Function SetItemSelected(handle As Integer, selected As Boolean) As Boolean
+            Dim item = _rows(handle)
+            If String.IsNullOrEmpty(SelectorField) Then Return If(selected, _selected.Add(KeyOf(item)), _selected.Remove(KeyOf(item)))
+            If IsSelectedItem(item) = selected Then Return False
+            SetRowCellValue(handle, SelectorField, selected)
+            Return True
+        End Function
 
         Private Sub SelectionTouched(action As CollectionChangeAction, rowHandle As Integer)
             PushSelectionToHost()
@@ -1380,7 +1410,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Try
                 For r = 0 To h.RowCount - 1
                     Dim hd = HandleOfHostRow(r)
-                    Dim s = hd >= 0 AndAlso _selected.Contains(KeyOf(_rows(hd)))
+                    Dim s = hd >= 0 AndAlso IsSelectedItem(_rows(hd))
                     If h.Rows(r).Selected <> s Then h.Rows(r).Selected = s
                 Next
             Finally
@@ -1394,7 +1424,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim handle = HandleOfHostRow(e.RowIndex)
             If handle < 0 OrElse handle >= _rows.Count Then Return
             If c Is Nothing Then
-                e.Value = _selected.Contains(KeyOf(_rows(handle)))
+                e.Value = IsSelectedItem(_rows(handle))
             ElseIf IsCheckColumn(c) Then
                 Dim v = GetRowCellValue(handle, c)
                 e.Value = v IsNot Nothing AndAlso Not TypeOf v Is DBNull AndAlso CBool(v)
@@ -1424,11 +1454,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim handle = HandleOfHostRow(e.RowIndex)
             If c Is Nothing Then
                 If handle >= 0 AndAlso handle < _rows.Count Then
-                    If CBool(e.Value) Then
-                        _selected.Add(KeyOf(_rows(handle)))
-                    Else
-                        _selected.Remove(KeyOf(_rows(handle)))
-                    End If
+                    SetItemSelected(handle, CBool(e.Value))
                     RaiseEvent SelectionChanged(Me, New DevExpress.Data.SelectionChangedEventArgs(If(CBool(e.Value), CollectionChangeAction.Add, CollectionChangeAction.Remove), handle))
                 End If
                 Return

@@ -191,6 +191,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Return OptionsSelection.MultiSelectMode = GridMultiSelectMode.CheckBoxRowSelect
             End Get
         End Property
+        Friend Overrides ReadOnly Property SelectorField As String
+            Get
+                Return If(CheckBoxSelectOn AndAlso MultiSelectOn, OptionsSelection.CheckBoxSelectorField, Nothing)
+            End Get
+        End Property
         Friend Overrides ReadOnly Property FilterRowOn As Boolean
             Get
                 Return OptionsView.ShowAutoFilterRow

@@ -206,6 +206,13 @@ Namespace DevExpress.XtraGrid
             End If
             Return MyBase.ProcessDialogKey(keyData)
         End Function
+
+        ' A click's tick in a check-box cell is taken at once, as the library takes it (the grid alone keeps it until the
+        ' cell is left).
+        Protected Overrides Sub OnCellContentClick(e As DataGridViewCellEventArgs)
+            MyBase.OnCellContentClick(e)
+            If IsCurrentCellInEditMode AndAlso TypeOf CurrentCell Is DataGridViewCheckBoxCell Then EndEdit()
+        End Sub
     End Class
 
     Public Class GridControl
@@ -280,9 +287,33 @@ Namespace DevExpress.XtraGrid
                     If Not ViewCollection.Contains(value) Then ViewCollection.Add(value)
                     value.GridControl = Me
                     value.Attach()
+                    Dim cv = TryCast(value, ColumnView)
+                    If cv IsNot Nothing Then AddHandler cv.FocusedRowChanged, Sub(s, e) ShowDetail()
                 End If
             End Set
         End Property
+
+        ' A level of LevelTree whose relation the main view's rows have shows the focused row's rows under that relation in
+        ' the level's view (LevelTemplate), in a part of the control below the main view.
+        Private _detail As GridControl
+
+        Private Sub ShowDetail()
+            Dim node = LevelTree.Nodes.FirstOrDefault(Function(n) n.LevelTemplate IsNot Nothing AndAlso Not String.IsNullOrEmpty(n.RelationName))
+            Dim view = TryCast(_mainView, ColumnView)
+            Dim drv = If(node Is Nothing OrElse view Is Nothing, Nothing, TryCast(view.GetRow(view.FocusedRowHandle), DataRowView))
+            If drv Is Nothing OrElse Not drv.Row.Table.ChildRelations.Contains(node.RelationName) Then
+                If _detail IsNot Nothing Then _detail.DataSource = Nothing
+                Return
+            End If
+            If _detail Is Nothing Then
+                _detail = New GridControl With {.Dock = DockStyle.Bottom, .Height = Math.Max(80, Height \ 3)}
+                Controls.Add(New Splitter With {.Dock = DockStyle.Bottom})
+                Controls.Add(_detail)
+                Host.BringToFront()
+                _detail.MainView = node.LevelTemplate
+            End If
+            _detail.DataSource = drv.CreateChildView(node.RelationName)
+        End Sub
 
         Public ReadOnly Property FocusedView As BaseView
             Get

@@ -259,16 +259,19 @@ Namespace DevExpress.XtraPivotGrid
         Inherits UserControl
         Implements ISupportInitialize
 
-        ' One result column: the column-field values, the data field, or a grand total.
+        ' One result column: the column-field values, the data field, or a total. A total counts the first Depth
+        ' values of its key (the grand total none, the total of an outer field's value that field's and the outer ones).
         Friend Class CellColumn
             Public Key As Object()
             Public DataField As PivotGridField
             Public IsTotal As Boolean
+            Public Depth As Integer = -1
         End Class
 
         Friend Class CellRow
             Public Key As Object()
             Public IsTotal As Boolean
+            Public Depth As Integer = -1
         End Class
 
         Private ReadOnly _grid As DataGridView
@@ -342,7 +345,18 @@ Namespace DevExpress.XtraPivotGrid
             Return String.Join(ChrW(1), key.Select(Function(v) If(v Is Nothing OrElse TypeOf v Is DBNull, "", v.ToString())))
         End Function
 
-        ' Groups the rows and collects each data field's values per cell.
+        Private Shared Function IsGrand(isTotal As Boolean, depth As Integer) As Boolean
+            Return isTotal AndAlso depth = 0
+        End Function
+
+        ' The text of the first depth values of a key, the depth told apart (0 is the grand total's).
+        Private Shared Function PrefixText(key As Object(), depth As Integer) As String
+            Return depth & ChrW(4) & If(depth = 0, "", KeyText(key.Take(depth).ToArray()))
+        End Function
+
+        ' Groups the rows and collects each data field's values per cell, for every depth of the row and column keys
+        ' (the grand totals and the totals of the outer fields' values). A field with TopValueCount keeps its first values
+        ' in its sort order within each value of the outer fields; the rows of the others count in no cell or total.
         Friend Sub EnsureResult()
             If Not _dirty Then Return
             _dirty = False
@@ -359,51 +373,122 @@ Namespace DevExpress.XtraPivotGrid
                            Dim pd = props.Find(f.FieldName, True)
                            Return If(pd Is Nothing, Nothing, pd.GetValue(item))
                        End Function
+            Dim items = list.Cast(Of Object)().ToList()
+            For Each axis In {_rowFields, _colFields}
+                For level = 0 To axis.Count - 1
+                    If axis(level).TopValueCount <= 0 Then Continue For
+                    Dim depth = level + 1, fs = axis
+                    Dim keys = items.Select(Function(item) fs.Take(depth).Select(Function(f) getv(item, f)).ToArray()).ToList()
+                    Dim distinct As New Dictionary(Of String, Object())
+                    For Each k In keys
+                        If Not distinct.ContainsKey(KeyText(k)) Then distinct.Add(KeyText(k), k)
+                    Next
+                    Dim kept As New HashSet(Of String), perParent As New Dictionary(Of String, Integer)
+                    For Each k In SortKeys(distinct.Values, fs.Take(depth).ToList(), items, getv)
+                        Dim parent = PrefixText(k, level), n = 0
+                        perParent.TryGetValue(parent, n)
+                        If n < fs(level).TopValueCount Then kept.Add(KeyText(k))
+                        perParent(parent) = n + 1
+                    Next
+                    items = items.Where(Function(item, i) kept.Contains(KeyText(keys(i)))).ToList()
+                Next
+            Next
             Dim rowKeys As New Dictionary(Of String, Object())
             Dim colKeys As New Dictionary(Of String, Object())
-            For Each item In list
+            For Each item In items
                 Dim rk = _rowFields.Select(Function(f) getv(item, f)).ToArray()
                 Dim ck = _colFields.Select(Function(f) getv(item, f)).ToArray()
                 Dim rt = KeyText(rk), ct = KeyText(ck)
                 If Not rowKeys.ContainsKey(rt) Then rowKeys.Add(rt, rk)
                 If Not colKeys.ContainsKey(ct) Then colKeys.Add(ct, ck)
                 For Each df In _dataFields
-                    For Each cellKey In {rt & ChrW(2) & ct, rt & ChrW(2) & "*", "*" & ChrW(2) & ct, "*" & ChrW(2) & "*"}
-                        Dim k = cellKey & ChrW(3) & df.Name & df.FieldName
-                        Dim l As List(Of Object) = Nothing
-                        If Not _values.TryGetValue(k, l) Then
-                            l = New List(Of Object)
-                            _values.Add(k, l)
-                        End If
-                        l.Add(getv(item, df))
+                    For rd = 0 To _rowFields.Count
+                        For cd = 0 To _colFields.Count
+                            Dim k = PrefixText(rk, rd) & ChrW(2) & PrefixText(ck, cd) & ChrW(3) & df.Name & df.FieldName
+                            Dim l As List(Of Object) = Nothing
+                            If Not _values.TryGetValue(k, l) Then
+                                l = New List(Of Object)
+                                _values.Add(k, l)
+                            End If
+                            l.Add(getv(item, df))
+                        Next
                     Next
                 Next
             Next
-            For Each rk In SortKeys(rowKeys.Values, _rowFields)
-                CellRows.Add(New CellRow With {.Key = rk})
+            ' Each outer field's value with two or more inner values gets its total after them (ShowRowTotals, ShowColumnTotals,
+            ' the field's Options.ShowTotals); the row grand total is the bottom row (ShowRowGrandTotals), the column grand
+            ' total the rightmost column (ShowColumnGrandTotals).
+            For Each t In WithTotals(SortKeys(rowKeys.Values, _rowFields, items, getv), _rowFields, OptionsView.ShowRowTotals)
+                CellRows.Add(New CellRow With {.Key = t.Item1, .IsTotal = t.Item2 < _rowFields.Count, .Depth = t.Item2})
             Next
-            ' The row grand total is the bottom row (ShowRowGrandTotals), the column grand total the rightmost column (ShowColumnGrandTotals).
-            If _rowFields.Count > 0 AndAlso OptionsView.ShowRowGrandTotals Then CellRows.Add(New CellRow With {.IsTotal = True})
+            If _rowFields.Count > 0 AndAlso OptionsView.ShowRowGrandTotals Then CellRows.Add(New CellRow With {.IsTotal = True, .Depth = 0})
             Dim dfs = If(_dataFields.Count > 0, _dataFields, New List(Of PivotGridField) From {Nothing})
-            For Each ck In SortKeys(colKeys.Values, _colFields)
+            For Each t In WithTotals(SortKeys(colKeys.Values, _colFields, items, getv), _colFields, OptionsView.ShowColumnTotals)
                 For Each df In dfs
-                    CellColumns.Add(New CellColumn With {.Key = ck, .DataField = df})
+                    CellColumns.Add(New CellColumn With {.Key = t.Item1, .DataField = df, .IsTotal = t.Item2 < _colFields.Count, .Depth = t.Item2})
                 Next
             Next
             If _colFields.Count > 0 AndAlso OptionsView.ShowColumnGrandTotals Then
                 For Each df In dfs
-                    CellColumns.Add(New CellColumn With {.IsTotal = True, .DataField = df})
+                    CellColumns.Add(New CellColumn With {.IsTotal = True, .DataField = df, .Depth = 0})
                 Next
             End If
         End Sub
 
-        Private Shared Function SortKeys(keys As IEnumerable(Of Object()), fields As List(Of PivotGridField)) As List(Of Object())
+        ' The sorted keys with each key's depth, and after the keys under an outer field's value that has two or more
+        ' inner values, that value's total (its depth that field's level + 1).
+        Private Shared Function WithTotals(keys As List(Of Object()), fields As List(Of PivotGridField), show As Boolean) As List(Of Tuple(Of Object(), Integer))
+            Dim result As New List(Of Tuple(Of Object(), Integer))
+            For i = 0 To keys.Count - 1
+                result.Add(Tuple.Create(keys(i), fields.Count))
+                If Not show Then Continue For
+                For level = fields.Count - 2 To 0 Step -1
+                    Dim depth = level + 1
+                    If Not fields(level).Options.ShowTotals Then Continue For
+                    If i + 1 < keys.Count AndAlso PrefixText(keys(i + 1), depth) = PrefixText(keys(i), depth) Then Continue For
+                    Dim inner As New HashSet(Of String)
+                    For j = i To 0 Step -1
+                        If PrefixText(keys(j), depth) <> PrefixText(keys(i), depth) Then Exit For
+                        inner.Add(PrefixText(keys(j), depth + 1))
+                    Next
+                    If inner.Count > 1 Then result.Add(Tuple.Create(keys(i), depth))
+                Next
+            Next
+            Return result
+        End Function
+
+        ' Sorts the keys field by field: by the field's value, or with SortBySummaryInfo by the summary of that data field
+        ' over the rows under the value; SortOrder Descending turns either round.
+        Private Shared Function SortKeys(keys As IEnumerable(Of Object()), fields As List(Of PivotGridField), items As List(Of Object), getv As Func(Of Object, PivotGridField, Object)) As List(Of Object())
             Dim result = keys.ToList()
             If fields.Count = 0 Then Return result
             Dim cmp = DevExpress.XtraGrid.Views.Base.ColumnView.ValueComparer.Instance
+            Dim summaries As New Dictionary(Of Integer, Dictionary(Of String, Object))
+            For i = 0 To fields.Count - 1
+                Dim df = fields(i).SortBySummaryInfo.Field
+                If df Is Nothing Then Continue For
+                Dim depth = i + 1, groups As New Dictionary(Of String, List(Of Object))
+                For Each item In items
+                    Dim k = PrefixText(fields.Take(depth).Select(Function(f) getv(item, f)).ToArray(), depth)
+                    Dim l As List(Of Object) = Nothing
+                    If Not groups.TryGetValue(k, l) Then
+                        l = New List(Of Object)
+                        groups.Add(k, l)
+                    End If
+                    l.Add(getv(item, df))
+                Next
+                summaries(i) = groups.ToDictionary(Function(g) g.Key, Function(g) Aggregate(g.Value, df.SummaryType))
+            Next
             result.Sort(Function(a, b)
                             For i = 0 To fields.Count - 1
-                                Dim c = cmp.Compare(a(i), b(i))
+                                Dim c = 0
+                                If summaries.ContainsKey(i) AndAlso PrefixText(a, i + 1) <> PrefixText(b, i + 1) Then
+                                    Dim sa As Object = Nothing, sb As Object = Nothing
+                                    summaries(i).TryGetValue(PrefixText(a, i + 1), sa)
+                                    summaries(i).TryGetValue(PrefixText(b, i + 1), sb)
+                                    c = cmp.Compare(sa, sb)
+                                End If
+                                If c = 0 Then c = cmp.Compare(a(i), b(i))
                                 If fields(i).SortOrder = PivotSortOrder.Descending Then c = -c
                                 If c <> 0 Then Return c
                             Next
@@ -431,8 +516,8 @@ Namespace DevExpress.XtraPivotGrid
 
         Private Function CellValue(row As CellRow, col As CellColumn) As Object
             If col.DataField Is Nothing Then Return Nothing
-            Dim rt = If(row.IsTotal OrElse _rowFields.Count = 0, "*", KeyText(row.Key))
-            Dim ct = If(col.IsTotal OrElse _colFields.Count = 0, "*", KeyText(col.Key))
+            Dim rt = PrefixText(row.Key, If(row.Depth < 0, _rowFields.Count, row.Depth))
+            Dim ct = PrefixText(col.Key, If(col.Depth < 0, _colFields.Count, col.Depth))
             Dim l As List(Of Object) = Nothing
             If Not _values.TryGetValue(rt & ChrW(2) & ct & ChrW(3) & col.DataField.Name & col.DataField.FieldName, l) Then Return Nothing
             Return Aggregate(l, col.DataField.SummaryType)
@@ -449,12 +534,12 @@ Namespace DevExpress.XtraPivotGrid
             EnsureResult()
             Dim ri = _rowFields.IndexOf(field)
             If ri >= 0 Then
-                If index < 0 OrElse index >= CellRows.Count OrElse CellRows(index).IsTotal Then Return Nothing
+                If index < 0 OrElse index >= CellRows.Count OrElse (CellRows(index).IsTotal AndAlso ri >= CellRows(index).Depth) Then Return Nothing
                 Return CellRows(index).Key(ri)
             End If
             Dim ci = _colFields.IndexOf(field)
             If ci >= 0 Then
-                If index < 0 OrElse index >= CellColumns.Count OrElse CellColumns(index).IsTotal Then Return Nothing
+                If index < 0 OrElse index >= CellColumns.Count OrElse (CellColumns(index).IsTotal AndAlso ci >= CellColumns(index).Depth) Then Return Nothing
                 Return CellColumns(index).Key(ci)
             End If
             Return Nothing
@@ -463,7 +548,7 @@ Namespace DevExpress.XtraPivotGrid
         Friend Function RowGrandTotal(rowIndex As Integer, dataField As PivotGridField) As Object
             EnsureResult()
             If rowIndex < 0 OrElse rowIndex >= CellRows.Count Then Return Nothing
-            Return CellValue(CellRows(rowIndex), New CellColumn With {.IsTotal = True, .DataField = dataField})
+            Return CellValue(CellRows(rowIndex), New CellColumn With {.IsTotal = True, .DataField = dataField, .Depth = 0})
         End Function
 
         Friend Function FocusedCellPoint() As Point
@@ -483,15 +568,20 @@ Namespace DevExpress.XtraPivotGrid
         Private Function CellText(row As CellRow, col As CellColumn) As String
             Dim v = CellValue(row, col)
             If col.DataField Is Nothing Then Return ""
-            Dim fmt = If(row.IsTotal OrElse col.IsTotal, col.DataField.GrandTotalCellFormat, col.DataField.CellFormat)
+            Dim fmt = If(IsGrand(row.IsTotal, row.Depth) OrElse IsGrand(col.IsTotal, col.Depth), col.DataField.GrandTotalCellFormat, If(row.IsTotal OrElse col.IsTotal, col.DataField.TotalCellFormat, col.DataField.CellFormat))
             If String.IsNullOrEmpty(fmt.FormatString) Then fmt = col.DataField.CellFormat
             Return fmt.Format(v)
         End Function
 
         Private Function ColumnHeader(col As CellColumn) As String
             Dim parts As New List(Of String)
-            If col.IsTotal Then
+            If IsGrand(col.IsTotal, col.Depth) Then
                 parts.Add("Grand Total")
+            ElseIf col.IsTotal Then
+                For i = 0 To col.Depth - 1
+                    parts.Add(_colFields(i).ValueFormat.Format(col.Key(i)))
+                Next
+                parts(parts.Count - 1) &= " Total"
             Else
                 For i = 0 To _colFields.Count - 1
                     parts.Add(_colFields(i).ValueFormat.Format(col.Key(i)))
@@ -520,7 +610,13 @@ Namespace DevExpress.XtraPivotGrid
                 For Each r In CellRows
                     Dim values As New List(Of Object)
                     For i = 0 To _rowFields.Count - 1
-                        values.Add(If(r.IsTotal, If(i = 0, "Grand Total", ""), FieldValueText(_rowFields(i), r.Key(i))))
+                        If IsGrand(r.IsTotal, r.Depth) Then
+                            values.Add(If(i = 0, "Grand Total", ""))
+                        ElseIf r.IsTotal Then
+                            values.Add(If(i = r.Depth - 1, FieldValueText(_rowFields(i), r.Key(i)) & " Total", ""))
+                        Else
+                            values.Add(FieldValueText(_rowFields(i), r.Key(i)))
+                        End If
                     Next
                     For Each c In CellColumns
                         values.Add(CellText(r, c))
@@ -554,7 +650,7 @@ Namespace DevExpress.XtraPivotGrid
             Dim d As New PivotCustomDrawCellEventArgs(CellValue(row, col))
             RaiseEvent CustomDrawCell(Me, d)
             If col.DataField IsNot Nothing Then
-                If row.IsTotal OrElse col.IsTotal Then col.DataField.Appearance.CellGrandTotal.ApplyTo(e.CellStyle) Else col.DataField.Appearance.Cell.ApplyTo(e.CellStyle)
+                If IsGrand(row.IsTotal, row.Depth) OrElse IsGrand(col.IsTotal, col.Depth) Then col.DataField.Appearance.CellGrandTotal.ApplyTo(e.CellStyle) Else col.DataField.Appearance.Cell.ApplyTo(e.CellStyle)
             End If
             d.Appearance.ApplyTo(e.CellStyle)
         End Sub
