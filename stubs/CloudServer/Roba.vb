@@ -54,6 +54,7 @@ Partial Public Class Store
                     End If
                     Dim nalogOtac = If(op.Name = "SaveZag", ProizvodiNaloga(ds, red, vrijednost("xDT")), "")
                     If op.Name = "SaveZag" Then ZavisniPamti(ds, red, vrijednost("xDT")) ' a calculation's dependent costs (Podforme.vb)
+                    If op.Name = "SaveZag" Then PlacanjaFakturePamti(firma, red, vrijednost("xDT")) ' an invoice's payment methods (PlacanjaFakture.vb)
                     Return Odgovor(op, New Dictionary(Of String, Object) From {{"newID", novo}, {"oldID", staro}, {"sOdgovor", nalogOtac}})
                 Case "Nivelacija_Nova", "Inventura_Nova", "InventuraPeriodicna_Nova"
                     Dim skladiste = CInt(vrijednost("Skladiste"))

@@ -196,6 +196,7 @@ Partial Public Class Store
         Dim podforma7 = Podforme7(op, firma, ulaz) : If podforma7 IsNot Nothing Then Return podforma7 ' the supplier price lists' own price list and min/max, a list's labels (Podforme7.vb)
         Dim podforma8 = Podforme8(op, firma, ulaz) : If podforma8 IsNot Nothing Then Return podforma8 ' the FEFO book's global change and daily control, the dynamic plan (Podforme8.vb)
         Dim podforma10 = Podforme10(op, firma, ulaz) : If podforma10 IsNot Nothing Then Return podforma10 ' the journal's cost split and reposting rules (Podforme10.vb)
+        Dim nacini = PlacanjaFakture(op, firma, ulaz) : If nacini IsNot Nothing Then Return nacini ' an invoice's payment methods (PlacanjaFakture.vb)
         Dim podforma6 = Podforme6(op, firma, ulaz) : If podforma6 IsNot Nothing Then Return podforma6 ' the wholesale invoice screen's sub-dialogs (Podforme6.vb)
         ' The goods inquiries, worked out from the goods documents that Roba.vb keeps (Kartice.vb).
         Dim upit = RobniUpiti(op, firma, ulaz)

@@ -359,7 +359,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             For Each kv In _filter.Values
                 Dim col = kv.Key, text = kv.Value
                 Dim cond = col.OptionsFilter.AutoFilterCondition
-                items = items.Where(Function(it) FilterMatch(DisplayTextOf(it, col), text, cond)).ToList()
+                items = items.Where(Function(it) FilterRowMatch(it, col, text, cond)).ToList()
             Next
             Dim keys = SortColumns()
             If keys.Count > 0 Then
@@ -725,38 +725,98 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return text
         End Function
 
-        Private Shared ReadOnly _editorsWithoutText As New HashSet(Of Object)
-
-        ' The text a column's editor shows for a value: a combo item's description or a lookup's display member (read late-bound).
+        ' The text a column's editor shows for a value: an image combo item's description or a lookup's display member.
         Private Shared Function EditorText(editor As Object, value As Object) As String
-            If _editorsWithoutText.Contains(editor) Then Return Nothing
-            Try
-                Select Case editor.GetType().Name
-                    Case "RepositoryItemImageComboBox"
-                        For Each it As Object In CType(editor.Items, IEnumerable)
-                            If ValuesEqual(it.Value, value) Then Return CStr(it.Description)
-                        Next
-                        Return Nothing
-                    Case "RepositoryItemLookUpEdit"
-                        Dim src As Object = editor.DataSource
-                        If src Is Nothing Then Return Nothing
-                        Dim vm = CStr(editor.ValueMember), dm = CStr(editor.DisplayMember)
-                        Dim props = ListBindingHelper.GetListItemProperties(src)
-                        Dim vp = props.Find(vm, True), dp = props.Find(dm, True)
-                        If vp Is Nothing OrElse dp Is Nothing Then Return Nothing
-                        For Each it As Object In CType(ListBindingHelper.GetList(src), IEnumerable)
-                            If ValuesEqual(vp.GetValue(it), value) Then Return Convert.ToString(dp.GetValue(it))
-                        Next
-                        Return Nothing
-                End Select
-            Catch ex As Exception When TypeOf ex Is MissingMemberException OrElse TypeOf ex Is InvalidCastException
-            End Try
-            _editorsWithoutText.Add(editor)
+            Dim ic = TryCast(editor, DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox)
+            If ic IsNot Nothing Then
+                For Each it As DevExpress.XtraEditors.Controls.ImageComboBoxItem In ic.Items
+                    If ValuesEqual(it.Value, value) Then Return it.Description
+                Next
+                Return Nothing
+            End If
+            Dim lu = TryCast(editor, DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase)
+            If lu Is Nothing OrElse lu.DisplayMember = "" Then Return Nothing
+            Dim r = lu.RowByValue(value)
+            If r Is Nothing Then Return Nothing
+            Return Convert.ToString(DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase.FieldOf(r, lu.DisplayMember))
+        End Function
+
+        ' A lookup or image combo column: its cells offer the editor's items.
+        Friend Shared Function IsChoiceColumn(c As GridColumn) As Boolean
+            Return TypeOf c.ColumnEdit Is DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox OrElse
+                (TypeOf c.ColumnEdit Is DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase AndAlso CType(c.ColumnEdit, DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase).DisplayMember <> "")
+        End Function
+
+        ' The texts a choice column's cell offers (its editor's items, as they are when the cell is edited).
+        Friend Function ChoiceTexts(hostColumn As Integer) As List(Of String)
+            Dim result As New List(Of String)
+            If hostColumn < 0 OrElse hostColumn >= _hostCols.Count OrElse _hostCols(hostColumn) Is Nothing Then Return result
+            Dim editor = _hostCols(hostColumn).ColumnEdit
+            Dim ic = TryCast(editor, DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox)
+            If ic IsNot Nothing Then
+                For Each it As DevExpress.XtraEditors.Controls.ImageComboBoxItem In ic.Items
+                    result.Add(If(it.Description, ""))
+                Next
+                Return result
+            End If
+            Dim lu = TryCast(editor, DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase)
+            Dim rs = If(lu Is Nothing, Nothing, lu.Rows())
+            If rs Is Nothing Then Return result
+            For Each r In rs
+                result.Add(Convert.ToString(DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase.FieldOf(r, lu.DisplayMember)))
+            Next
+            Return result
+        End Function
+
+        ' The value of the item a choice column's cell shows as the text: DBNull for no text, Nothing for a text of no item.
+        Private Shared Function ChoiceValue(editor As Object, text As String) As Object
+            If String.IsNullOrEmpty(text) Then Return DBNull.Value
+            Dim ic = TryCast(editor, DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox)
+            If ic IsNot Nothing Then
+                For Each it As DevExpress.XtraEditors.Controls.ImageComboBoxItem In ic.Items
+                    If it.Description = text Then Return it.Value
+                Next
+                Return Nothing
+            End If
+            Dim lu = CType(editor, DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase)
+            Dim rs = lu.Rows()
+            If rs Is Nothing Then Return Nothing
+            For Each r In rs
+                If Convert.ToString(DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase.FieldOf(r, lu.DisplayMember)) = text Then Return DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase.FieldOf(r, lu.ValueMember)
+            Next
             Return Nothing
         End Function
 
-        Private Function DisplayTextOf(item As Object, col As GridColumn) As String
-            Return col.DisplayFormat.Format(ItemValue(item, col, col.FieldName))
+        ' The auto-filter row matches as the library does: a lookup or image combo column on the text it shows, a text
+        ' column on its text, any other on its value (Equals: the typed text read as the value's type; else the value's text).
+        Private Function FilterRowMatch(item As Object, col As GridColumn, text As String, cond As AutoFilterCondition) As Boolean
+            Dim value = ItemValue(item, col, col.FieldName)
+            If IsChoiceColumn(col) Then Return FilterMatch(EditorText(col.ColumnEdit, value), text, cond)
+            If value Is Nothing OrElse TypeOf value Is DBNull OrElse TypeOf value Is String Then Return FilterMatch(Convert.ToString(value), text, cond)
+            If cond = AutoFilterCondition.Equals Then
+                Dim typed = TypedFilterValue(text.Trim(), value.GetType())
+                If typed IsNot Nothing Then
+                    If TypeOf value Is Date AndAlso CDate(typed).TimeOfDay = TimeSpan.Zero Then Return CDate(value).Date = CDate(typed)
+                    Return ValuesEqual(value, typed)
+                End If
+            End If
+            Return FilterMatch(Convert.ToString(value), text, cond)
+        End Function
+
+        ' The typed filter text as a value of the type, or Nothing where it is none.
+        Private Shared Function TypedFilterValue(text As String, t As Type) As Object
+            Try
+                If t Is GetType(Date) Then
+                    Dim d As Date
+                    Return If(Date.TryParse(text, d), CObj(d), Nothing)
+                End If
+                If t Is GetType(Decimal) OrElse t Is GetType(Double) OrElse t Is GetType(Single) OrElse t Is GetType(Integer) OrElse t Is GetType(Short) OrElse t Is GetType(Long) OrElse t Is GetType(Byte) Then
+                    Return Convert.ChangeType(Decimal.Parse(text, Globalization.NumberStyles.Any), t)
+                End If
+                Return Convert.ChangeType(text, t)
+            Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
+                Return Nothing
+            End Try
         End Function
 
         ' The row's object in the data source (a DataRowView for a table).
@@ -1127,6 +1187,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         ' ---- hit test, customization, clipboard ----
+        ' pt is in the grid control's coordinates (as its and the view's mouse events give it).
         Public Function CalcHitInfo(pt As Point) As GridHitInfo
             Dim hi As New GridHitInfo With {.HitPoint = pt}
             Dim h = _attachedHost
@@ -1250,8 +1311,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler h.ColumnDisplayIndexChanged, AddressOf Host_ColumnDisplayIndexChanged
             AddHandler h.CellFormatting, AddressOf Host_CellFormatting
             AddHandler h.CellPainting, AddressOf Host_CellPainting
-            AddHandler h.MouseDown, Sub(s, e) RaiseEvent MouseDown(Me, e)
-            AddHandler h.MouseMove, Sub(s, e) RaiseEvent MouseMove(Me, e)
+            AddHandler h.MouseDown, Sub(s, e) RaiseEvent MouseDown(Me, h.Owner.NaGridu(e))
+            AddHandler h.MouseMove, Sub(s, e) RaiseEvent MouseMove(Me, h.Owner.NaGridu(e))
             AddHandler h.EditingControlShowing, Sub(s, e) RaiseEvent ShownEditor(Me, EventArgs.Empty)
             AddHandler h.DataError, Sub(s, e) e.ThrowException = False
             AddHandler h.CurrentCellDirtyStateChanged, Sub(s, e)
@@ -1292,7 +1353,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Function
 
         Private Function HostSignature() As String
-            Return String.Join("|", DisplayColumns().Select(Function(c) c.FieldName & ":" & c.GetTextCaption() & ":" & c.Width & ":" & IsCheckColumn(c))) & "|" & (CheckBoxSelectOn AndAlso MultiSelectOn)
+            Return String.Join("|", DisplayColumns().Select(Function(c) c.FieldName & ":" & c.GetTextCaption() & ":" & c.Width & ":" & IsCheckColumn(c) & ":" & IsChoiceColumn(c))) & "|" & (CheckBoxSelectOn AndAlso MultiSelectOn)
         End Function
 
         Friend Overrides Sub ApplyToHost()
@@ -1316,6 +1377,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                     End If
                     For Each c In vis
                         Dim dc As DataGridViewColumn = If(IsCheckColumn(c), CType(New DataGridViewCheckBoxColumn(), DataGridViewColumn), New DataGridViewTextBoxColumn())
+                        If IsChoiceColumn(c) AndAlso Not IsCheckColumn(c) Then dc.CellTemplate = New DevExpress.XtraGrid.ChoiceCell()
                         dc.HeaderText = If(c.OptionsColumn.ShowCaption, c.GetTextCaption(), "")
                         dc.Name = c.Name
                         dc.MinimumWidth = Math.Max(2, Math.Min(c.MinWidth, c.Width))
@@ -1434,14 +1496,12 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Return
             End If
             Dim value = e.Value
-            If _editor IsNot Nothing Then _editor.EditValue = value
-            If handle = GridControl.NewItemRowHandle Then
-                ' the first value typed into the new item row adds a record
-                handle = AddNewItem()
-                If handle < 0 Then Return
-            End If
             Dim t = c.ColumnType
-            If TypeOf value Is String AndAlso t IsNot GetType(String) AndAlso t IsNot GetType(Object) Then
+            If IsChoiceColumn(c) Then
+                ' a choice cell gives the shown text of the item picked: the column keeps the item's value
+                value = ChoiceValue(c.ColumnEdit, Convert.ToString(value))
+                If value Is Nothing Then Return
+            ElseIf TypeOf value Is String AndAlso t IsNot GetType(String) AndAlso t IsNot GetType(Object) Then
                 Dim s = CStr(value).Trim()
                 If s = "" Then
                     value = DBNull.Value
@@ -1457,6 +1517,12 @@ Namespace DevExpress.XtraGrid.Views.Base
                         Return
                     End Try
                 End If
+            End If
+            If _editor IsNot Nothing Then _editor.EditValue = value
+            If handle = GridControl.NewItemRowHandle Then
+                ' the first value entered into the new item row adds a record (a text that is no value adds none)
+                handle = AddNewItem()
+                If handle < 0 Then Return
             End If
             SetRowCellValue(handle, c, value)
         End Sub

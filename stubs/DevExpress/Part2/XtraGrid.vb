@@ -208,6 +208,91 @@ Namespace DevExpress.XtraGrid
         End Function
     End Class
 
+    ' A cell of a lookup or image combo column: shows the item's text and is edited with a list of the editor's items.
+    Friend Class ChoiceCell
+        Inherits DataGridViewTextBoxCell
+
+        Public Overrides ReadOnly Property EditType As Type
+            Get
+                Return GetType(ChoiceEditingControl)
+            End Get
+        End Property
+
+        Public Overrides Sub InitializeEditingControl(rowIndex As Integer, initialFormattedValue As Object, dataGridViewCellStyle As DataGridViewCellStyle)
+            ' Mono's text box cell would put its own text box in place of the list: the list is set up here instead.
+            Dim cb = TryCast(DataGridView.EditingControl, ChoiceEditingControl)
+            Dim view = TryCast(CType(DataGridView, GridHost).Owner.MainView, ColumnView)
+            If cb Is Nothing OrElse view Is Nothing Then Return
+            cb.EditingControlDataGridView = DataGridView
+            cb.EditingControlRowIndex = rowIndex
+            cb.ApplyCellStyleToEditingControl(dataGridViewCellStyle)
+            cb.Items.Clear()
+            cb.Items.AddRange(view.ChoiceTexts(ColumnIndex).Cast(Of Object)().ToArray())
+            cb.SelectedIndex = cb.Items.IndexOf(Convert.ToString(initialFormattedValue))
+            cb.EditingControlValueChanged = False
+        End Sub
+    End Class
+
+    Friend Class ChoiceEditingControl
+        Inherits ComboBox
+        Implements IDataGridViewEditingControl
+
+        Public Sub New()
+            DropDownStyle = ComboBoxStyle.DropDownList
+        End Sub
+
+        Public Property EditingControlDataGridView As DataGridView Implements IDataGridViewEditingControl.EditingControlDataGridView
+        Public Property EditingControlRowIndex As Integer Implements IDataGridViewEditingControl.EditingControlRowIndex
+        Public Property EditingControlValueChanged As Boolean Implements IDataGridViewEditingControl.EditingControlValueChanged
+
+        Public Property EditingControlFormattedValue As Object Implements IDataGridViewEditingControl.EditingControlFormattedValue
+            Get
+                Return If(SelectedIndex >= 0, CStr(Items(SelectedIndex)), "")
+            End Get
+            Set(value As Object)
+                SelectedIndex = Items.IndexOf(Convert.ToString(value))
+            End Set
+        End Property
+
+        Public ReadOnly Property EditingPanelCursor As Cursor Implements IDataGridViewEditingControl.EditingPanelCursor
+            Get
+                Return Cursors.Default
+            End Get
+        End Property
+
+        Public ReadOnly Property RepositionEditingControlOnValueChange As Boolean Implements IDataGridViewEditingControl.RepositionEditingControlOnValueChange
+            Get
+                Return False
+            End Get
+        End Property
+
+        Public Sub ApplyCellStyleToEditingControl(dataGridViewCellStyle As DataGridViewCellStyle) Implements IDataGridViewEditingControl.ApplyCellStyleToEditingControl
+            Font = dataGridViewCellStyle.Font
+        End Sub
+
+        Public Function EditingControlWantsInputKey(keyData As Keys, dataGridViewWantsInputKey As Boolean) As Boolean Implements IDataGridViewEditingControl.EditingControlWantsInputKey
+            Select Case keyData And Keys.KeyCode
+                Case Keys.Up, Keys.Down, Keys.PageUp, Keys.PageDown, Keys.Home, Keys.End, Keys.F4
+                    Return True
+            End Select
+            Return Not dataGridViewWantsInputKey
+        End Function
+
+        Public Function GetEditingControlFormattedValue(context As DataGridViewDataErrorContexts) As Object Implements IDataGridViewEditingControl.GetEditingControlFormattedValue
+            Return EditingControlFormattedValue
+        End Function
+
+        Public Sub PrepareEditingControlForEdit(selectAll As Boolean) Implements IDataGridViewEditingControl.PrepareEditingControlForEdit
+        End Sub
+
+        Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
+            MyBase.OnSelectedIndexChanged(e)
+            If EditingControlDataGridView Is Nothing Then Return
+            EditingControlValueChanged = True
+            EditingControlDataGridView.NotifyCurrentCellDirty(True)
+        End Sub
+    End Class
+
     Public Class GridControl
         Inherits UserControl
         Implements ISupportInitialize
@@ -244,10 +329,15 @@ Namespace DevExpress.XtraGrid
             AddHandler Host.KeyPress, Sub(s, e) OnKeyPress(e)
             AddHandler Host.Click, Sub(s, e) OnClick(e)
             AddHandler Host.DoubleClick, Sub(s, e) OnDoubleClick(e)
-            AddHandler Host.MouseClick, Sub(s, e) OnMouseClick(e)
-            AddHandler Host.MouseDown, Sub(s, e) OnMouseDown(e)
-            AddHandler Host.MouseUp, Sub(s, e) OnMouseUp(e)
+            AddHandler Host.MouseClick, Sub(s, e) OnMouseClick(NaGridu(e))
+            AddHandler Host.MouseDown, Sub(s, e) OnMouseDown(NaGridu(e))
+            AddHandler Host.MouseUp, Sub(s, e) OnMouseUp(NaGridu(e))
         End Sub
+
+        ' A mouse event of the inner DataGridView in the grid control's coordinates (those the library's events carry).
+        Friend Function NaGridu(e As MouseEventArgs) As MouseEventArgs
+            Return New MouseEventArgs(e.Button, e.Clicks, e.X + Host.Left, e.Y + Host.Top, e.Delta)
+        End Function
 
         Friend Sub OnHostKeyDown(e As KeyEventArgs)
             RaiseEvent ProcessGridKey(Me, e)
