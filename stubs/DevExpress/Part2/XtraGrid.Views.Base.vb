@@ -1402,6 +1402,8 @@ Namespace DevExpress.XtraGrid.Views.Base
                     If c Is Nothing Then Continue For
                     Dim si = sorts.FirstOrDefault(Function(s) s.Column Is c)
                     h.Columns(i).HeaderCell.SortGlyphDirection = If(si Is Nothing, SortOrder.None, If(si.SortOrder = DevExpress.Data.ColumnSortOrder.Descending, SortOrder.Descending, SortOrder.Ascending))
+                    ' A check box the column does not let edit is not toggled by its click (Mono's cell would show its own toggle).
+                    If TypeOf h.Columns(i) Is DataGridViewCheckBoxColumn Then h.Columns(i).ReadOnly = Not (IsEditable AndAlso c.OptionsColumn.AllowEdit AndAlso Not c.OptionsColumn.ReadOnly)
                 Next
                 PushFocusToHost()
                 PushSelectionToHost()
