@@ -58,7 +58,11 @@ Public Class classMojaFirmaImages
         Else
             ' With no bytes, the form still gets a callback, with an empty message and no stream,
             ' so it can finish the refresh.
-            _clientApp.Invoke(_callClientRefresh, String.Empty, _JeLiHeader, Nothing)
+            Try
+                _clientApp.Invoke(_callClientRefresh, String.Empty, _JeLiHeader, Nothing)
+            Catch ex As InvalidOperationException
+                ' The screen was closed meanwhile (saved, or disposed and its handle gone): it takes no picture.
+            End Try
         End If
     End Sub
 

@@ -686,10 +686,10 @@ Partial Public Class MainForm
             gShowTodo = True
         End If
 
-        ' The key is opened writable because SetValue needs write access. SetValue with a Boolean
+        ' The key is opened writable (made on a user's first click) because SetValue needs write access. SetValue with a Boolean
         ' stores the text "True" or "False" as a string value, not a DWORD, so anything reading
         ' ShowToDo back must parse text.
-        Dim rkey As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\lorneTra\BelneRio", True)
+        Dim rkey As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\lorneTra\BelneRio")
         Try
             ' The new state is written before the form is shown or closed, so the stored setting
             ' follows the button even if showing or closing the panel fails afterwards.

@@ -43,6 +43,8 @@ Public Class Server
         _store.Seed(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "seed"))
         If seed IsNot Nothing Then _store.Seed(seed)
         _signIn = New SignIn(users, kripto("EncryptString"), kripto("DecryptString"))
+        ' Every company of the users file has its record (Refresh_MojaFirma) from the start, as the real server holds one.
+        _signIn.ZapisiFirme(_store)
         _listener.Prefixes.Add("http://127.0.0.1:" & port & "/")
     End Sub
 

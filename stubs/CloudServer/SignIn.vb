@@ -25,6 +25,26 @@ Public Class SignIn
         If sifriraj Is Nothing Then Console.Error.WriteLine("CloudServer: modPomocneFunkcije.EncryptString is not in the program's build; US_PASSWORD goes out as in " & fajl)
     End Sub
 
+    ''' <summary>
+    ''' Gives each company of the users file its record (family MojaFirma, what Refresh_MojaFirma gives and GetFirma reads)
+    ''' in its plainest working form: the name as the file names it, the home currency the program lists first (KM), an
+    ''' empty invoice text (RTF, whose text the invoice screen searches) and the invoice and pro-forma text choices
+    ''' (FakturaText, PredracunText, which My company parses as numbers) at 0. A value a seed kept stays; only those
+    ''' missing are filled in.
+    ''' </summary>
+    Public Sub ZapisiFirme(store As Store)
+        For Each f As DataRow In _korisnici.Tables("Firma").Rows
+            Dim ds = store.Sacuvano(CStr(f("FirmaID")), "MojaFirma")
+            If ds.Tables.Count = 0 Then ds.Tables.Add("MojaFirma")
+            Dim t = ds.Tables(0)
+            If t.Rows.Count = 0 Then t.Rows.Add(t.NewRow())
+            For Each v In {Tuple.Create("FirmaIme", CStr(f("Naziv"))), Tuple.Create("DomVal", "KM"), Tuple.Create("RTF", ""), Tuple.Create("FakturaText", "0"), Tuple.Create("PredracunText", "0")}
+                If Not t.Columns.Contains(v.Item1) Then t.Columns.Add(v.Item1)
+                If IsDBNull(t.Rows(0)(v.Item1)) Then t.Rows(0)(v.Item1) = v.Item2
+            Next
+        Next
+    End Sub
+
     ''' <summary>Answers the operations that this stand-in serves itself; Nothing for the others.</summary>
     Public Function Obradi(op As Operacija, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
         Dim izlaz As New Dictionary(Of String, Object)

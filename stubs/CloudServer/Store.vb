@@ -46,6 +46,13 @@ Partial Public Class Store
         Next
     End Sub
 
+    ''' <summary>A company's kept data of one family, made when none is kept yet (the companies' records, SignIn.ZapisiFirme).</summary>
+    Public Function Sacuvano(firma As String, ime As String) As DataSet
+        SyncLock _lock
+            Return Kept(firma, ime, True)
+        End SyncLock
+    End Function
+
     Public Shared Function Razlozi(ime As String, ByRef porodica As String) As VrstaOperacije
         Dim dijelovi = ime.Split("_"c).Where(Function(d) d <> "").ToList()
         Dim vrsta = VrstaOperacije.Citanje
