@@ -18,7 +18,7 @@ Public Class JobsAlatiTests
     End Sub
 
     ' What the documents start from and the program has no save of (as JobsFaktureTests): a wholesale warehouse (1) with the
-    ' signed-in user's right, the unit, the articles' prices there, the tariff and the company's record; the server's seed.
+    ' signed-in user's right, the unit, the articles' prices there and the tariff; the server's seed (the company's record is the server's own).
     Friend Shared Function Podaci() As String
         Dim folder = Path.Combine(Path.GetTempPath(), "JobsAlati_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
@@ -39,7 +39,6 @@ Public Class JobsAlatiTests
         pisi("SkladCijene_Stream", "tblSkladCijene", {"SKC_SKLADISTE", "SKC_SIFRA", "SKC_NC", "SKC_CIJENABEZ", "SKC_CIJENASA", "SKC_AKTIVNO"},
              {New Object() {1, "A1", "8", "10", "11.70", "true"}, New Object() {1, "A2", "4", "5", "5.85", "true"}})
         pisi("Tarife", "tblTarife", {"TAR_BROJ", "TAR_NAZIV", "TAR_POSTO", "TAR_Aktivno"}, {New Object() {"E", "PDV 17%", 17, 1}})
-        pisi("MojaFirma", "tblMojaFirma", {"FirmaIme", "DomVal", "RTF", "FakturaText", "PredracunText"}, {New Object() {"Demo d.o.o.", "BAM", "", "0", "0"}})
         Return folder
     End Function
 

@@ -17,10 +17,8 @@ Public Class JobsBezMenija2Tests
         IO.Directory.CreateDirectory(folder)
         Dim ds As New DataSet("MojaFirma")
         Dim t = ds.Tables.Add("tblMojaFirma")
-        For Each k In {"FirmaIme", "JIB", "DomVal", "FakturaText", "PredracunText"}
-            t.Columns.Add(k)
-        Next
-        t.Rows.Add("Demo d.o.o.", "4200000000001", "BAM", "0", "0")
+        t.Columns.Add("JIB")
+        t.Rows.Add("4200000000001")
         ds.WriteXml(IO.Path.Combine(folder, "MojaFirma.xml"), XmlWriteMode.IgnoreSchema)
         server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, folder, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
         server.Start()

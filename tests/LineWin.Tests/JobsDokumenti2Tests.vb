@@ -25,7 +25,7 @@ Public Class JobsDokumenti2Tests
 
     ' What the orders start from and the program has no save of (SkladForm only lists the warehouses): a
     ' wholesale (1), a retail (2) and a production (3) warehouse with the signed-in user's right on each, the
-    ' company's record (its currency), the tariff and a unit; written as the server's seed (rows only).
+    ' tariff and a unit; written as the server's seed (rows only). The company's record is the server's own.
     Friend Shared Function Podaci() As String
         Dim folder = Path.Combine(Path.GetTempPath(), "JobsDokumenti2_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
@@ -54,7 +54,6 @@ Public Class JobsDokumenti2Tests
         ' Two exchange rates the server keeps.
         pisi("KursnaLista", "tblKursnaLista", {"KL_ID", "KL_VALUTA", "KL_DATUMOD", "KL_KURS"},
              {New Object() {1, "EUR", "2026-01-01T00:00:00", "1.95583"}, New Object() {2, "USD", "2026-01-01T00:00:00", "1.8"}})
-        pisi("MojaFirma", "tblMojaFirma", {"FirmaIme", "DomVal", "RTF", "FakturaText", "PredracunText"}, {New Object() {"Demo d.o.o.", "BAM", "", "0", "0"}})
         Return folder
     End Function
 
@@ -181,9 +180,9 @@ Public Class JobsDokumenti2Tests
             Assert.True(SacekajDok(Function() fak.GCZag.DataSource IsNot Nothing))
             Dim valute = CType(fak.LookUpValuta.Properties.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("VALUTA"))).ToList()
             Assert.Contains("EUR", valute)
-            Assert.Contains("BAM", valute)
+            Assert.Contains("KM", valute)
             Klik(fak.btnNovoZaglavlje)
-            Assert.Equal("BAM", fak.LookUpValuta.EditValue)
+            Assert.Equal("KM", fak.LookUpValuta.EditValue)
             ZatvoriPoruke(Sub() fak.Close())
         End Using
     End Sub

@@ -48,7 +48,7 @@ Public Class JobsFUTests
         pisi("Artikli", "tblArtikli", {"ART_SIFRA", "ART_NAZIV", "ART_JM", "ART_GRUPA", "ART_TARIFA", "ART_MASA", "ART_MASABRUTO"},
              {New Object() {"U1", "Servis racunara", "h", "1", "E", "50", "58.5"}, New Object() {"U2", "Odrzavanje mreze", "h", "1", "E", "30", "35.1"}})
         Directory.CreateDirectory(Path.Combine(folder, DemoFirma))
-        pisi(Path.Combine(DemoFirma, "MojaFirma"), "MojaFirma", {"FirmaIme", "DomVal", "KontoDobavljacBHPravno"}, {New Object() {"Demo d.o.o.", "KM", "4320"}})
+        pisi(Path.Combine(DemoFirma, "MojaFirma"), "MojaFirma", {"KontoDobavljacBHPravno"}, {New Object() {"4320"}})
         Return folder
     End Function
 

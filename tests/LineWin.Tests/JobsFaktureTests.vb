@@ -24,7 +24,7 @@ Public Class JobsFaktureTests
 
     ' What the invoices start from and the program has no save of (SkladForm only lists the warehouses): a
     ' wholesale (1), a retail (2) and a production (3) warehouse with the signed-in user's right on each, the
-    ' company's record (its currency), the tariff and a unit; written as the server's seed (rows only).
+    ' tariff and a unit; written as the server's seed (rows only). The company's record is the server's own.
     Private Shared Function Podaci() As String
         Dim folder = Path.Combine(Path.GetTempPath(), "JobsFakture_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
@@ -48,7 +48,6 @@ Public Class JobsFaktureTests
         pisi("SkladCijene_Stream", "tblSkladCijene", {"SKC_SKLADISTE", "SKC_SIFRA", "SKC_NC", "SKC_CIJENABEZ", "SKC_CIJENASA", "SKC_AKTIVNO"},
              {New Object() {1, "A1", "8", "10", "11.70", "true"}, New Object() {1, "A2", "4", "5", "5.85", "true"}, New Object() {2, "A1", "8", "10", "11.70", "true"}, New Object() {3, "A1", "8", "10", "11.70", "true"}})
         pisi("Tarife", "tblTarife", {"TAR_BROJ", "TAR_NAZIV", "TAR_POSTO", "TAR_Aktivno"}, {New Object() {"E", "PDV 17%", 17, 1}})
-        pisi("MojaFirma", "tblMojaFirma", {"FirmaIme", "DomVal", "RTF", "FakturaText", "PredracunText"}, {New Object() {"Demo d.o.o.", "BAM", "", "0", "0"}})
         Return folder
     End Function
 

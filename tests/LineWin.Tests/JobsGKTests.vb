@@ -120,15 +120,8 @@ Public Class JobsGKTests
     End Sub
 
     <Fact>
-    Public Sub MojaFirmaSavesNameAndAddressAndWarnsAUserWithoutTheSystemRight()
-        Dim t As New DataTable("MojaFirma")
-        For Each kolona In {"FirmaIme", "Adresa", "FakturaText", "PredracunText"}
-            t.Columns.Add(kolona)
-        Next
-        t.Rows.Add("Demo", "Adresa 0", "0", "0")
-        SacuvajNaServeru("MojaFirma", t)
-        OsvjeziMojaFirma(gFirmaGUID)
-        Assert.Equal("Demo", GetFirma().FirmaIme)
+    Public Sub MojaFirmaWarnsAUserWithoutTheSystemRight()
+        ' Saving a name and address, from the stand-in's own record of the company: JobsMojaFirmaTests.
         Using f As New MainForm
             Dim prava = GetUser.UserRights(gFirmaGUID)
             Dim sistemski = prava.Sistemski
@@ -139,14 +132,7 @@ Public Class JobsGKTests
             Finally
                 prava.Sistemski = sistemski
             End Try
-            Dim m = Prikazi(Of MojaFirmaForm)(f, Nothing, f.OsnovniMojaFirma)
-            m.txtNazivFirme.Text = "Demo d.o.o."
-            m.txtAdresa.Text = "Titova 1"
-            Klik(m.btnSnimi)
-            Assert.True(SacekajDok(Function() m.IsDisposed))
         End Using
-        Assert.Equal("Demo d.o.o.", GetFirma().FirmaIme)
-        Assert.Equal("Titova 1", GetFirma().Adresa)
     End Sub
 
     <Fact>

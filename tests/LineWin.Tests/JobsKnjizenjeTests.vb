@@ -56,7 +56,7 @@ Public Class JobsKnjizenjeTests
         pisi("SkladUserRights", "tblSkladUserRights", {"SUR_ID", "SUR_USERID", "SUR_SKLADISTE", "SUR_VRSTAPRAVA"}, {New Object() {1, GetUser.UserID, 1, 4}})
         pisi("VrsteNaloga", "tblVrsteNaloga", {"VN", "VN_NAZIV", "VN_Aktivno"}, {New Object() {"10", "Izlazne fakture", 1}})
         Directory.CreateDirectory(Path.Combine(folder, DemoFirma))
-        pisi(Path.Combine(DemoFirma, "MojaFirma"), "MojaFirma", {"FirmaIme", "DomVal", "RTF", "FakturaText", "PredracunText", "KontoKupacBHPravno", "KontoIzlazniPDV"}, {New Object() {"Demo d.o.o.", "KM", "", "0", "0", "2110", "4700"}})
+        pisi(Path.Combine(DemoFirma, "MojaFirma"), "MojaFirma", {"KontoKupacBHPravno", "KontoIzlazniPDV"}, {New Object() {"2110", "4700"}})
         Return folder
     End Function
 

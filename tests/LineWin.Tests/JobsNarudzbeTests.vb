@@ -25,7 +25,7 @@ Public Class JobsNarudzbeTests
 
     ' What the orders start from and the program has no save of (SkladForm only lists the warehouses): a
     ' wholesale (1), a retail (2) and a production (3) warehouse with the signed-in user's right on each, the
-    ' company's record (its currency), the tariff and a unit; written as the server's seed (rows only).
+    ' tariff and a unit; written as the server's seed (rows only). The company's record is the server's own.
     Friend Shared Function Podaci() As String
         Dim folder = Path.Combine(Path.GetTempPath(), "JobsNarudzbe_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
@@ -51,7 +51,6 @@ Public Class JobsNarudzbeTests
         pisi("Tarife", "tblTarife", {"TAR_BROJ", "TAR_NAZIV", "TAR_POSTO", "TAR_Aktivno"}, {New Object() {"E", "PDV 17%", 17, 1}})
         ' Two ways of payment (the order's header names one).
         pisi("NaciniPlacanja", "tblNaciniPlacanja", {"NP_ID", "NP_NAZIV", "NP_AKTIVNO"}, {New Object() {1, "Gotovina", 1}, New Object() {2, "Virman", 1}})
-        pisi("MojaFirma", "tblMojaFirma", {"FirmaIme", "DomVal", "RTF", "FakturaText", "PredracunText"}, {New Object() {"Demo d.o.o.", "BAM", "", "0", "0"}})
         Return folder
     End Function
 

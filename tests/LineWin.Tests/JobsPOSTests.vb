@@ -44,7 +44,7 @@ Public Class JobsPOSTests
         pisi("SkladPOS", "tblSkladPOS", {"SKL_ID", "POS_VRSTA_SKLADISTA", "POS_ENABLEGUEST"}, {New Object() {2, 2, 0}})
         pisi("SkladUserRights", "tblSkladUserRights", {"SUR_ID", "SUR_USERID", "SUR_SKLADISTE", "SUR_VRSTAPRAVA"}, {New Object() {1, GetUser.UserID, 2, 4}})
         pisi("Partneri", "tblPartneri", {"P_SIFRA", "P_NAZIV", "P_TIP", "P_Aktivno"}, {New Object() {"K0", "Kupac gotovinski", "1", 1}})
-        pisi("MojaFirma", "MojaFirma", {"FirmaIme", "DomVal", "RTF", "GenerickiPartnerMaloprodaje", "KontoKupacBHFizicko"}, {New Object() {"Firma d.o.o.", "KM", "", "K0", "2110"}})
+        pisi("MojaFirma", "MojaFirma", {"GenerickiPartnerMaloprodaje", "KontoKupacBHFizicko"}, {New Object() {"K0", "2110"}})
         pisi("NaciniPlacanja", "tblNaciniPlacanja", {"NP_ID", "NP_NAZIV", "NP_TIP", "NP_AKTIVNO"}, {New Object() {1, "Gotovina", 0, 1}})
         pisi("ObrJed", "tblObrJed", {"OJ_ID", "OJ_NAZIV", "OJ_Aktivno"}, {New Object() {"1", "Centrala", 1}})
         pisi("Tarife", "tblTarife", {"TAR_BROJ", "TAR_NAZIV", "TAR_POSTO", "TAR_Aktivno"}, {New Object() {"E", "PDV 17%", "17", 1}})

@@ -60,7 +60,7 @@ Public Class JobsRMTests
              (From s In {1, 2, 3, 4} From a In {({"A1", "1.00", "1.71", "2.00"}), ({"A2", "0.50", "0.85", "1.00"})} Select New Object() {s, a(0), a(1), a(2), a(3), "true", "true", "0"}).ToArray())
         ' The firm's settings the documents read (home currency, the proposed suppliers' accounts, in the VAT system), as its settings
         ' screen saves them.
-        pisi("MojaFirma", "MojaFirma", {"FirmaIme", "DomVal", "KontoDobavljacBHPravno", "KontoDobavljacSTPravno", "RTF", "USistemuPDV"}, {New Object() {"Firma d.o.o.", "KM", "4320", "4320", "", "true"}})
+        pisi("MojaFirma", "MojaFirma", {"KontoDobavljacBHPravno", "KontoDobavljacSTPravno", "USistemuPDV"}, {New Object() {"4320", "4320", "true"}})
         Return folder
     End Function
 

@@ -70,7 +70,7 @@ Public Class JobsServis2Tests
         pisi("ModelVozila", "tbsModeliVozila", {"MO_ID", "MO_TIPID", "MO_NAZIV"}, {New Object() {1, 1, "Golf 8"}, New Object() {2, 2, "Octavia RS"}})
         pisi("Karoserija", "tbsOblikVozila", {"OB_ID", "OB_NAZIV"}, {New Object() {1, "Limuzina"}, New Object() {2, "Karavan"}})
         pisi("VrsteVozila", "tbsVrsteVozila", {"VV_ID", "VV_NAZIV"}, {New Object() {1, "Putnicko"}})
-        pisi("MojaFirma", "MojaFirma", {"FirmaIme", "DomVal", "RTF", "USistemuPDV"}, {New Object() {"Firma d.o.o.", "KM", "", "true"}})
+        pisi("MojaFirma", "MojaFirma", {"USistemuPDV"}, {New Object() {"true"}})
         Return folder
     End Function
 

@@ -69,7 +69,7 @@ Public Class JobsUpitiTests
               New Object() {"U1", "Servis racunara", "h", "2", "E", "347", "true", "3", "50", "58.5"}, New Object() {"U2", "Odrzavanje mreze", "h", "2", "E", "347", "true", "4", "30", "35.1"}})
         pisi("SkladCijene_Stream", "tblSkladCijene", {"SKC_SKLADISTE", "SKC_SIFRA", "SKC_NC", "SKC_CIJENABEZ", "SKC_CIJENASA", "SKC_AKTIVNO", "SKC_WEB_IDE", "SKC_MINMARZA", "SKC_MINKOL", "SKC_MAXKOL"},
              (From s In {1, 2, 3, 4} From a In {({"A1", "1.00", "1.71", "2.00", "10", "50"}), ({"A2", "0.50", "0.85", "1.00", "5", "50"})} Select New Object() {s, a(0), a(1), a(2), a(3), "true", "true", "0", a(4), a(5)}).ToArray())
-        pisi("MojaFirma", "MojaFirma", {"FirmaIme", "DomVal", "KontoDobavljacBHPravno", "KontoDobavljacSTPravno", "RTF", "USistemuPDV", "FakturaText", "PredracunText"}, {New Object() {"Firma d.o.o.", "KM", "4320", "4320", "", "true", "0", "0"}})
+        pisi("MojaFirma", "MojaFirma", {"KontoDobavljacBHPravno", "KontoDobavljacSTPravno", "USistemuPDV"}, {New Object() {"4320", "4320", "true"}})
         Return folder
     End Function
 
