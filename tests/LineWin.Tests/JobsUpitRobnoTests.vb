@@ -60,7 +60,7 @@ Public Class JobsUpitRobnoTests
              {New Object() {"A1", "Mlijeko", "l", "1", "E", "346", "true", "1"}, New Object() {"A2", "Hljeb", "kom", "1", "E", "346", "true", "2"}})
         pisi("SkladCijene_Stream", "tblSkladCijene", {"SKC_SKLADISTE", "SKC_SIFRA", "SKC_NC", "SKC_CIJENABEZ", "SKC_CIJENASA", "SKC_AKTIVNO", "SKC_WEB_IDE", "SKC_MINMARZA"},
              (From s In {1, 2, 3, 4} From a In {({"A1", "1.00", "1.71", "2.00"}), ({"A2", "0.50", "0.85", "1.00"})} Select New Object() {s, a(0), a(1), a(2), a(3), "true", "true", "0"}).ToArray())
-        pisi("MojaFirma", "MojaFirma", {"FirmaIme", "DomVal", "KontoDobavljacBHPravno", "KontoDobavljacSTPravno", "RTF", "USistemuPDV", "FakturaText", "PredracunText"}, {New Object() {"Firma d.o.o.", "KM", "4320", "4320", "", "true", "0", "0"}})
+        pisi("MojaFirma", "MojaFirma", {"KontoDobavljacBHPravno", "KontoDobavljacSTPravno", "USistemuPDV"}, {New Object() {"4320", "4320", "true"}})
         Return folder
     End Function
 
