@@ -90,7 +90,7 @@ Public Class JobsGKUpitTests
             r("GKM_KONTO") = s(5) : r("K_OPISKONTA") = konto("K_OPISKONTA") : r("K_TIPKONTA") = If(IsDBNull(konto("K_TIPKONTA")), CObj(DBNull.Value), CStr(konto("K_TIPKONTA")))
             r("GKM_PARTNER") = s(6) : r("PARTNER") = s(7)
             r("GKM_DOK") = "DOK-" & s(1) : r("GKM_DATDOK") = datum : r("GKM_OPIS") = "Nalog " & s(0) & "-" & s(1)
-            r("GKM_DUGUJE") = CDec(s(8)) : r("GKM_POTRAZUJE") = CDec(s(9))
+            r("GKM_DUGUJE") = CDec(s(8)) : r("GKM_POTRAZUJE") = CDec(s(9)) : r("GKM_SALDO") = CDec(s(8)) - CDec(s(9))
             If s.Length > 10 Then r("GKM_OBRJED") = s(10) : r("ObrJedNaziv") = s(11)
             t.Rows.Add(r)
             Dim poruka As String = String.Empty

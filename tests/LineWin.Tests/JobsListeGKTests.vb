@@ -152,7 +152,8 @@ Public Class JobsListeGKTests
 
     ' The payment's closing of invoices (GKUnosPodataka -> GKDnevniForm -> GKSingleForm, the partner's label ->
     ' GKZatvaranjeForm, GK_ZatvaranjeRacuna) of P1's payment of 350 on a customer account: P1's invoices DOK-5 (50) and DOK-3
-    ' (300) are listed, not P2's DOK-3 (200); closing with none ticked warns.
+    ' (300) are listed, not P2's DOK-3 (200); closing with none ticked warns; both ticked are shown closed (50, 300, total 350)
+    ' and become the journal's two credit lines of 50 and 300.
     <Fact>
     Public Sub PaymentClosingListsTheChosenPartnersInvoices()
         JobsGKTests.SifreZaNalog()
@@ -172,13 +173,19 @@ Public Class JobsListeGKTests
             JobsGKExportTests.Potvrdi(s.txtPartner)
             s.deDatumDok.EditValue = Today
             s.cePotrazuje.EditValue = 350D
-            Dim racuni As List(Of String) = Nothing
+            Dim racuni As List(Of String) = Nothing, zatvoreni As List(Of String) = Nothing
             Assert.Equal(1, UDijalogu(Of GKZatvaranjeForm)(Sub() Klik(s.lblPartner),
                                                            Sub(z)
                                                                racuni = Enumerable.Range(0, z.GView.RowCount).Select(Function(i) CStr(z.GView.GetRowCellValue(i, "PARTNER") & ":" & z.GView.GetRowCellValue(i, "RACUN") & ":" & CDec(z.GView.GetRowCellValue(i, "IZNOS")).ToString("0"))).ToList()
                                                                Klik(z.btnZatvaranje)
+                                                               Izbor(z).SelectRow(0, True) : Izbor(z).SelectRow(1, True)
+                                                               zatvoreni = Enumerable.Range(0, 2).Select(Function(i) z.GView.GetRowCellDisplayText(i, z.colZATVORENO)).Concat({z.txtZatvoreneUplate.Text}).ToList()
+                                                               Klik(z.btnZatvaranje)
                                                            End Sub))
             Assert.Equal({"P1:DOK-5:50", "P1:DOK-3:300"}, racuni)
+            Assert.Equal({"50.00", "300.00", "350.00"}, zatvoreni)
+            Dim linije = classGKDnevni.PopulateGrid("10", "11", CShort(Now.Year), 0).Rows.Cast(Of DataRow)().Where(Function(r) CStr(r("GKM_NALOG")) = "11").Select(Function(r) r("GKM_PARTNER") & ":" & r("GKM_KONTO") & ":" & r("GKM_DOK") & ":" & CDec(r("GKM_POTRAZUJE")).ToString("0"))
+            Assert.Equal({"P1:2110:DOK-3:300", "P1:2110:DOK-5:50"}, linije.OrderBy(Function(x) x))
             s.Close()
             d.Close()
         End Using
