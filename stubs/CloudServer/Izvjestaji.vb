@@ -228,6 +228,9 @@ Partial Public Class Store
     ''' (sNizGrupa, none: all). Vrsta 0 ("odgodjeno") names no rule in the program and gives no lines.</summary>
     Private Function Zbirna(firma As String, ulaz As Dictionary(Of String, Object)) As DataSet
         Dim odgovor As DataSet = IspisFakture(firma, 0)
+        ' The tax recapitulation (Porezi, filled below): per tariff and rate, the lines' base and tax; there, empty, when no lines are given.
+        Dim porezi = odgovor.Tables.Add("Porezi")
+        porezi.Columns.Add("RMS_TARIFA") : porezi.Columns.Add("RMS_POREZPOS", GetType(Decimal)) : porezi.Columns.Add("Osnovica", GetType(Decimal)) : porezi.Columns.Add("Porez", GetType(Decimal))
         Dim vrsta = CInt(ulaz("Vrsta"))
         Dim sklad = Convert.ToString(ulaz("NizSkladista")).Split(","c).Select(Function(x) x.Trim()).ToList()
         Dim grupe = Convert.ToString(ulaz("sNizGrupa")).Split(","c).Select(Function(x) x.Trim()).Where(Function(x) x <> "").ToList()
@@ -250,9 +253,6 @@ Partial Public Class Store
                 Next
             Next
         End SyncLock
-        ' The tax recapitulation (Porezi): per tariff and rate, the lines' base and tax.
-        Dim porezi = odgovor.Tables.Add("Porezi")
-        porezi.Columns.Add("RMS_TARIFA") : porezi.Columns.Add("RMS_POREZPOS", GetType(Decimal)) : porezi.Columns.Add("Osnovica", GetType(Decimal)) : porezi.Columns.Add("Porez", GetType(Decimal))
         For Each g In odgovor.Tables("Faktura").Rows.Cast(Of DataRow)().GroupBy(Function(x) Convert.ToString(x("RMS_TARIFA")) & "|" & Convert.ToString(x("RMS_POREZPOS"))).OrderBy(Function(x) x.Key)
             porezi.Rows.Add(g.First()("RMS_TARIFA"), g.First()("RMS_POREZPOS"), g.Sum(Function(x) CDec(x("OSNOVICA"))), g.Sum(Function(x) CDec(x("POREZ_PRECIZNI"))))
         Next
