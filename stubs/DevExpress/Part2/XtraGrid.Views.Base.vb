@@ -326,8 +326,7 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Private Function ItemValue(item As Object, column As GridColumn, fieldName As String) As Object
             If item Is Nothing Then Return Nothing
-            ' an unbound column always takes its value from CustomUnboundColumnData, even where the data has a field of its name
-            Dim pd = If(column IsNot Nothing AndAlso column.UnboundType <> DevExpress.Data.UnboundColumnType.Bound, Nothing, FindProperty(fieldName))
+            Dim pd = FindProperty(fieldName)
             If pd IsNot Nothing Then
                 Dim drv = TryCast(item, DataRowView)
                 If drv IsNot Nothing Then
@@ -689,9 +688,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim drv = TryCast(item, DataRowView)
             _syncing = True
             Try
-                If col IsNot Nothing AndAlso col.UnboundType <> DevExpress.Data.UnboundColumnType.Bound Then
-                    RaiseEvent CustomUnboundColumnData(Me, New CustomColumnDataEventArgs(col, IndexInList(item), False, value))
-                ElseIf drv IsNot Nothing AndAlso drv.Row.Table.Columns.Contains(field) AndAlso drv.Row.Table.Columns(field).ColumnName = field Then
+                If drv IsNot Nothing AndAlso drv.Row.Table.Columns.Contains(field) AndAlso drv.Row.Table.Columns(field).ColumnName = field Then
                     drv.Row(field) = If(value Is Nothing, DBNull.Value, value)
                 Else
                     Dim pd = FindProperty(field)
