@@ -297,8 +297,8 @@ Public Class ScreensDTests
     <Fact>
     Public Sub AnalizaRizikaGrupeRptHasAColumnPerFieldOfTheAnalysis()
         Using r As New AnalizaRizikaGrupeRpt("x", "SviSveSva", New Date(2026, 1, 1), New Date(2026, 12, 31), True, 30, 60, 90, 120)
-            Assert.Equal("Rizik", r.DataMember)
-            Assert.Equal(4, r.Detail.Controls.Count)
+            Assert.Equal("DTAnalizaRizika", r.DataMember)
+            Assert.Equal(9, r.Detail.Controls.Count)
         End Using
     End Sub
 
