@@ -88,6 +88,8 @@ Partial Public Class Store
                     t.Rows(i)("ART_ZEMLJAPORIJEKLA") = If(a IsNot Nothing AndAlso a.Table.Columns.Contains("ART_ZEMLJAPORIJEKLA"), a("ART_ZEMLJAPORIJEKLA"), DBNull.Value)
                 Next
             End SyncLock
+            ' In the sort sent encrypted (IspisListe.vb).
+            Poredaj(t, ulaz("xSortirano"), AddressOf IspisnaKolona, "RBR")
             Return New Dictionary(Of String, Object) From {{"", ispis}}
         End If
         ' The supplier orders' line wizard (NarudzbeDobavljaca_WizardStavkiByte): the articles of the warehouse's price list

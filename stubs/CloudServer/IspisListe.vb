@@ -4,7 +4,9 @@
 ' levelling's print (CloudRM Report_Nivelacija). One row a kept line of the header sent (tblRMSta RMZ_ID), in table
 ' RobnoTablica, with its header's RMZ_ columns and its article's ART_ columns, in the order the sort names: the
 ' SQL sort the screens make ("dbo.tblArtikli.ART_NAZIV DESC,dbo.tblRMSta.RMS_ID ASC"), each part by the column after
-' its last dot; a column no row has is passed over, the lines' own order (RMS_ID) last.
+' its last dot; a column no row has is passed over, the lines' own order (RMS_ID) last. That reading of the sort (Redoslijed,
+' Poredaj) also orders the lines of an invoice's print (PrintFaktura, PrintFaktura_FU: Dokumenti.vb, Store.vb) and of a
+' supplier order's (PrintNarudzbaDOB, Store.vb).
 Partial Public Class Store
 
     ''' <summary>The answer of PrintReports, PrintLabele or Report_Nivelacija; Nothing for any other operation.</summary>
@@ -45,15 +47,36 @@ Partial Public Class Store
                 t.Rows.Add(red)
             Next
         End SyncLock
-        Dim redoslijed = String.Join(",", Desifrirano(ulaz("xSort")).Split(","c).Select(Function(d) d.Trim().Split(" "c)).Where(Function(d) d(0) <> "").
-                                     Select(Function(d) Tuple.Create(d(0).Substring(d(0).LastIndexOf("."c) + 1), If(d.Length > 1 AndAlso d(d.Length - 1).ToUpperInvariant() = "DESC", "DESC", "ASC"))).
-                                     Where(Function(d) t.Columns.Contains(d.Item1)).Select(Function(d) d.Item1 & " " & d.Item2).Concat({"RMS_ID ASC"}))
         Dim odgovor As New DataSet("Izvjestaji1")
-        t.DefaultView.Sort = redoslijed
+        t.DefaultView.Sort = Redoslijed(ulaz("xSort"), t, Function(k) k, "RMS_ID")
         odgovor.Tables.Add(t.DefaultView.ToTable("RobnoTablica"))
         Dim rezultat As New Dictionary(Of String, Object) From {{"", Napravi(op.ReturnType, "Result", odgovor, VrstaOperacije.Citanje, Nothing)}}
         If op.Params.Any(Function(p) p.IsByRef) Then rezultat("sMessage") = ""
         Return rezultat
+    End Function
+
+    ''' <summary>The SQL sort sent encrypted (read with Desifrirano) as a sort of table t: each part by the column after its last
+    ''' dot, named in t by kolona (Nothing or a column t lacks: passed over), then posljednja (the lines' own order) ascending.</summary>
+    Friend Shared Function Redoslijed(poslano As Object, t As DataTable, kolona As Func(Of String, String), posljednja As String) As String
+        Return String.Join(",", Desifrirano(poslano).Split(","c).Select(Function(d) d.Trim().Split(" "c)).Where(Function(d) d(0) <> "").
+                                Select(Function(d) Tuple.Create(kolona(d(0).Substring(d(0).LastIndexOf("."c) + 1)), If(d.Length > 1 AndAlso d(d.Length - 1).ToUpperInvariant() = "DESC", "DESC", "ASC"))).
+                                Where(Function(d) d.Item1 IsNot Nothing AndAlso t.Columns.Contains(d.Item1)).Select(Function(d) d.Item1 & " " & d.Item2).Concat({posljednja & " ASC"}))
+    End Function
+
+    ''' <summary>The rows of t put in the sort sent encrypted (Redoslijed; an invoice's print names the kept columns by IspisKolone).</summary>
+    Friend Shared Sub Poredaj(t As DataTable, poslano As Object, kolona As Func(Of String, String), posljednja As String)
+        t.DefaultView.Sort = Redoslijed(poslano, t, kolona, posljednja)
+        Dim poredano = t.DefaultView.ToTable()
+        t.Rows.Clear()
+        For Each r As DataRow In poredano.Rows
+            t.ImportRow(r)
+        Next
+    End Sub
+
+    ''' <summary>An invoice's print column of a kept column the sort names (IspisKolone; the article's code is the line's).</summary>
+    Friend Shared Function IspisnaKolona(k As String) As String
+        Dim par = IspisKolone.FirstOrDefault(Function(x) x(1) = If(k = "ART_SIFRA", "RMS_SIFRA", k))
+        Return If(par Is Nothing, Nothing, par(0))
     End Function
 
 End Class

@@ -299,7 +299,12 @@ Partial Public Class Store
         If op.Name = "UF_Snimi" Then Return SnimiUlaznuFakturu(firma, ulaz)
         If op.Name = "PopulateGridUlazneFaktureZag" OrElse op.Name = "UF_Load" Then Return New Dictionary(Of String, Object) From {{"", Napravi(op.ReturnType, "Result", UlazneFakture(firma, op.Name = "UF_Load", ulaz), vrsta, Nothing)}, {"sMessage", ""}}
         ' A service invoice's print data (PrintFaktura_FU): its kept header and lines, one row a line, under the names the report reads.
-        If op.Name = "PrintFaktura_FU" Then Return New Dictionary(Of String, Object) From {{"", IspisFakture(firma, CInt(ulaz("FazID")))}}
+        ' Its lines in the sort sent encrypted (IspisListe.vb).
+        If op.Name = "PrintFaktura_FU" Then
+            Dim ispis = IspisFakture(firma, CInt(ulaz("FazID")))
+            Poredaj(ispis.Tables("Faktura"), ulaz("xSortirano"), AddressOf IspisnaKolona, "RBR")
+            Return New Dictionary(Of String, Object) From {{"", ispis}}
+        End If
         ' The hotel's settings, the visit window's lookups and the guest lists are made from the kept property, rooms, room types and categories, articles, prices and stays.
         ' The front desk, the journal, a partner's balance and the folio (Hotel.vb).
         Dim obracun = If(op.Contract = "ICloudHotel", HotelObracun(firma, op, ulaz), Nothing)
@@ -348,6 +353,8 @@ Partial Public Class Store
                     Next
                     t.Rows.Add(red)
                 Next
+                ' In the sort sent encrypted (IspisListe.vb), by the columns the lines have.
+                Poredaj(t, ulaz("xSortirano"), Function(k) k, "RMS_ID")
                 ispis.Tables.Add(t)
             End SyncLock
             Return New Dictionary(Of String, Object) From {{"", ispis}, {"sMessage", ""}}

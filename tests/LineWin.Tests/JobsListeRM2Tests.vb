@@ -102,4 +102,23 @@ Public Class JobsListeRM2Tests
         End Using
     End Sub
 
+    ' The invoice's print window (VP Fakture -> btnPrint -> FakturePrintForm), kind 3 (RMGarancija, its sort sent encrypted to
+    ' PrintFaktura), with the lines sorted by name in the invoice's screen: Hljeb (A2) prints before Mlijeko (A1).
+    <Fact>
+    Public Sub InvoicesPrintFollowsTheSortSent()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim fak = JobsKnjizenjeTests.Pokreni(Of FaktureForm)(f, f.rpVP, f.btnVPFakture)
+            Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso fak.GVSta.RowCount = 2))
+            fak.GVSta.Columns.Cast(Of DevExpress.XtraGrid.Columns.GridColumn)().First(Function(c) c.FieldName = "ART_NAZIV").SortOrder = DevExpress.Data.ColumnSortOrder.Ascending
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(fak.btnPrint)))
+            Dim p = Application.OpenForms.OfType(Of FakturePrintForm)().Single()
+            p.rgVrstaDokumenta.EditValue = CShort(3)
+            Dim tekst = JobsBezMenija2Tests.TekstPregleda(Sub() Klik(p.btnPrint))
+            Assert.True(tekst.IndexOf("Hljeb") >= 0 AndAlso tekst.IndexOf("Hljeb") < tekst.IndexOf("Mlijeko"), tekst)
+            p.Close()
+            ZatvoriPoruke(Sub() fak.Close())
+        End Using
+    End Sub
+
 End Class
