@@ -313,9 +313,14 @@ Namespace DevExpress.XtraGrid.Views.Base
             PostRefresh()
         End Sub
 
-        Friend Function FindProperty(fieldName As String) As PropertyDescriptor
+        ''' <summary>The data's field of the name, the exact name first; for a bound column (anyCase) also in another case.</summary>
+        Friend Function FindProperty(fieldName As String, Optional anyCase As Boolean = True) As PropertyDescriptor
             If _props Is Nothing OrElse String.IsNullOrEmpty(fieldName) Then Return Nothing
-            Return _props.Find(fieldName, False)
+            Return If(_props.Find(fieldName, False), If(anyCase, _props.Find(fieldName, True), Nothing))
+        End Function
+
+        Private Shared Function Vezana(column As GridColumn) As Boolean
+            Return column Is Nothing OrElse column.UnboundType = DevExpress.Data.UnboundColumnType.Bound
         End Function
 
         Private Shared Function KeyOf(item As Object) As Object
@@ -326,7 +331,7 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Private Function ItemValue(item As Object, column As GridColumn, fieldName As String) As Object
             If item Is Nothing Then Return Nothing
-            Dim pd = FindProperty(fieldName)
+            Dim pd = FindProperty(fieldName, Vezana(column))
             If pd IsNot Nothing Then
                 Dim drv = TryCast(item, DataRowView)
                 If drv IsNot Nothing Then
@@ -688,10 +693,10 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim drv = TryCast(item, DataRowView)
             _syncing = True
             Try
-                If drv IsNot Nothing AndAlso drv.Row.Table.Columns.Contains(field) AndAlso drv.Row.Table.Columns(field).ColumnName = field Then
+                If drv IsNot Nothing AndAlso drv.Row.Table.Columns.Contains(field) AndAlso (drv.Row.Table.Columns(field).ColumnName = field OrElse Vezana(col)) Then
                     drv.Row(field) = If(value Is Nothing, DBNull.Value, value)
                 Else
-                    Dim pd = FindProperty(field)
+                    Dim pd = FindProperty(field, Vezana(col))
                     If pd IsNot Nothing Then
                         pd.SetValue(item, value)
                     ElseIf col IsNot Nothing Then
