@@ -149,12 +149,7 @@ Partial Public Class Store
                     Dim obaveza = Convert.ToString(zag("VZ_OB_" & vrsta(1)))
                     For Each strana In {Tuple.Create(obaveza, prelazni, iznos, 0D), Tuple.Create(prelazni, obaveza, 0D, iznos)}
                         id += 1
-                        Dim l = gk.NewRow()
-                        l("GKM_ID") = id : l("GKM_VN") = vn : l("GKM_NALOG") = nalog : l("GKM_DATNALOG") = datum : l("GKM_GODINA") = datum.Year
-                        l("GKM_KONTO") = strana.Item1 : l("GKM_PROTUKONTO") = strana.Item2 : l("GKM_PARTNER") = st("VS_RADNIKID")
-                        l("GKM_OPIS") = "Volonteri " & (CInt(Val(Convert.ToString(zag("VZ_MJESEC")))) - 800) & "/" & Convert.ToString(zag("VZ_GODINA")) : l("GKM_DOK") = zagId : l("GKM_DATDOK") = datum
-                        l("GKM_DUGUJE") = strana.Item3 : l("GKM_POTRAZUJE") = strana.Item4 : l("GKM_SALDO") = strana.Item3 - strana.Item4 : l("GKM_KNJIZENO") = False
-                        gk.Rows.Add(l)
+                        VolonterskaStavka(gk, id, vn, nalog, datum, strana, st("VS_RADNIKID"), zag, zagId)
                     Next
                 Next
             Next

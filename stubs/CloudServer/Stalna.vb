@@ -643,17 +643,23 @@ Partial Public Class Store
                     Dim trosak = Convert.ToString(zag("VZ_TR_" & vrsta(1))), obaveza = Convert.ToString(zag("VZ_OB_" & vrsta(1)))
                     For Each strana In {Tuple.Create(trosak, obaveza, iznos, 0D), Tuple.Create(obaveza, trosak, 0D, iznos)}
                         id += 1
-                        Dim l = gk.NewRow()
-                        l("GKM_ID") = id : l("GKM_VN") = vn : l("GKM_NALOG") = nalog : l("GKM_DATNALOG") = datum : l("GKM_GODINA") = datum.Year
-                        l("GKM_KONTO") = strana.Item1 : l("GKM_PROTUKONTO") = strana.Item2 : l("GKM_PARTNER") = st("VS_RADNIKID")
-                        l("GKM_OPIS") = "Volonteri " & (CInt(Val(Convert.ToString(zag("VZ_MJESEC")))) - 800) & "/" & Convert.ToString(zag("VZ_GODINA")) : l("GKM_DOK") = CStr(zagId) : l("GKM_DATDOK") = datum
-                        l("GKM_DUGUJE") = strana.Item3 : l("GKM_POTRAZUJE") = strana.Item4 : l("GKM_SALDO") = strana.Item3 - strana.Item4 : l("GKM_KNJIZENO") = False
-                        gk.Rows.Add(l)
+                        VolonterskaStavka(gk, id, vn, nalog, datum, strana, st("VS_RADNIKID"), zag, CStr(zagId))
                     Next
                 Next
             Next
             Return New Dictionary(Of String, Object) From {{"sMessage", ""}}
         End SyncLock
     End Function
+
+    ''' <summary>One debit or credit line (strana: account, counter-account, debit, credit) of a volunteers' ledger order for a
+    ''' worker (VOL_FinNalog, and its PelriTec transfer in Licencirano.vb).</summary>
+    Private Shared Sub VolonterskaStavka(gk As DataTable, id As Decimal, vn As String, nalog As String, datum As Date, strana As Tuple(Of String, String, Decimal, Decimal), radnik As Object, zag As DataRow, zagId As String)
+        Dim l = gk.NewRow()
+        l("GKM_ID") = id : l("GKM_VN") = vn : l("GKM_NALOG") = nalog : l("GKM_DATNALOG") = datum : l("GKM_GODINA") = datum.Year
+        l("GKM_KONTO") = strana.Item1 : l("GKM_PROTUKONTO") = strana.Item2 : l("GKM_PARTNER") = radnik
+        l("GKM_OPIS") = "Volonteri " & (CInt(Val(Convert.ToString(zag("VZ_MJESEC")))) - 800) & "/" & Convert.ToString(zag("VZ_GODINA")) : l("GKM_DOK") = zagId : l("GKM_DATDOK") = datum
+        l("GKM_DUGUJE") = strana.Item3 : l("GKM_POTRAZUJE") = strana.Item4 : l("GKM_SALDO") = strana.Item3 - strana.Item4 : l("GKM_KNJIZENO") = False
+        gk.Rows.Add(l)
+    End Sub
 
 End Class
