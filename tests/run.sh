@@ -12,7 +12,7 @@ runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.conso
 dll=tests/LineWin.Tests/bin/Debug/LineWin.Tests.dll
 out=tests/LineWin.Tests/bin/Debug/results
 rm -rf "$out" && mkdir -p "$out"
-rc=0
+rc=0; bad=
 if [ -z "${DISPLAY:-}" ]; then
   # One Xvfb display for the whole run, stopped at its end. Its number is one whose lock file (/tmp/.X<n>-lock) no
   # other server holds: Xvfb takes the lock or stops, and a number taken is passed over (Xvfb -displayfd takes no lock:
@@ -60,7 +60,7 @@ else
       if { [ $try = 1 ] && [ $r -ne 0 ]; } || { [ $try = 2 ] && { [ $r = 134 ] || [ $r = 139 ]; }; }; then echo "$c: failed (exit $r), once more"; cp "$log" "$out/$c.$try.log"; rm -f "$out/$c.xml"
       else break; fi
     done
-    if [ $r -ne 0 ]; then rc=$r; echo "$c: exit $r"; fi
+    if [ $r -ne 0 ]; then rc=$r; echo "$c: exit $r"; bad="$bad $c($r)"; fi
   done
 fi
 python3 - "$out" <<'PY' || true
@@ -69,6 +69,9 @@ p = f = s = 0
 for x in glob.glob(sys.argv[1] + '/*.xml'):
     a = ET.parse(x).getroot().find('assembly')
     p += int(a.get('passed')); f += int(a.get('failed')) + int(a.get('errors', 0)); s += int(a.get('skipped'))
+    for t in a.iter('test'):
+        if t.get('result') == 'Fail': print('failed:', t.get('name'))
 print(f"{p} passed, {f} failed, {s} skipped")
 PY
+[ -z "$bad" ] || echo "classes failed:$bad"
 exit $rc
