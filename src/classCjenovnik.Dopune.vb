@@ -217,7 +217,7 @@ Partial Public Class classCjenovnik
     Friend Shared Sub VratiArtikalCjenovnikuSaCijenama(ByVal Sifra As String, ByVal Skladiste As Short, ByVal NC As Decimal, ByVal VPC As Decimal, ByVal MPC As Decimal, ByVal VS As Byte)
         Dim wSVC As CloudArtikli.CloudArtikliClient = KlijentArtikli()
         Try
-            wSVC.VratiArtikalCjenovnikuSaCijenama(gFirmaGUID, Skladiste, Sifra, NC, VPC, MPC, VS)
+            JednosmjerniPoziv(Sub() wSVC.VratiArtikalCjenovnikuSaCijenama(gFirmaGUID, Skladiste, Sifra, NC, VPC, MPC, VS))
             wSVC.Close()
         Catch ex As Exception
             wSVC.Abort()

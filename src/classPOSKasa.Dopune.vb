@@ -134,7 +134,7 @@ Partial Public Class classPOSKasa
         ws.ClientCredentials.UserName.Password = gAutoLoginPassword
         ws.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudRMPOS2"))
         Try
-            ws.OznaciPredracunIzPOSa(New CloudRMPOS2.OznaciPredracunIzPOSa(gFirmaGUID, FakID, PredrID))
+            JednosmjerniPoziv(Sub() ws.OznaciPredracunIzPOSa(New CloudRMPOS2.OznaciPredracunIzPOSa(gFirmaGUID, FakID, PredrID)))
             ws.Close()
         Catch ex1 As System.Net.WebException
             ws.Abort()

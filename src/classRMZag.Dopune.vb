@@ -342,7 +342,7 @@ Partial Public Class classRMZag
     Friend Shared Sub Faktura_UbaciBF(ByVal FazID As Integer, ByVal BF As String)
         Dim wSVC As CloudRM.CloudRMClient = KlijentRM()
         Try
-            wSVC.Fakture_UbaciBF(gFirmaGUID, FazID, BF)
+            JednosmjerniPoziv(Sub() wSVC.Fakture_UbaciBF(gFirmaGUID, FazID, BF))
             wSVC.Close()
         Catch ex As Exception
             wSVC.Abort()
@@ -594,7 +594,7 @@ Partial Public Class classRMZag
     Friend Sub OznaciAvansnuFakturuStorniranom(ByVal AvansnaID As Integer, ByVal NovaStornoID As Integer)
         Dim wSVC As CloudRM.CloudRMClient = KlijentRM()
         Try
-            wSVC.OznaciAvansnuFakturuStorniranom(gFirmaGUID, AvansnaID, NovaStornoID)
+            JednosmjerniPoziv(Sub() wSVC.OznaciAvansnuFakturuStorniranom(gFirmaGUID, AvansnaID, NovaStornoID))
             wSVC.Close()
         Catch ex As Exception
             wSVC.Abort()

@@ -14,7 +14,7 @@ Partial Public Class classServisiRM
     Friend Shared Sub Oznaka_UpisNaPostojeciDokument(ByVal ZagID As Integer, ByVal Oznaka As String)
         Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
         Try
-            client.RobniDokumenti_UbacivanjeOznaka(gFirmaGUID, ZagID, Oznaka)
+            JednosmjerniPoziv(Sub() client.RobniDokumenti_UbacivanjeOznaka(gFirmaGUID, ZagID, Oznaka))
             client.Close()
         Catch ex As Exception
             client.Abort()
@@ -38,7 +38,7 @@ Partial Public Class classServisiRM
     Friend Shared Sub TKM_UpisNaPostojeciDokument(ByVal ZagID As Integer, ByVal TKM As String)
         Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
         Try
-            client.RobniDokumenti_UbacivanjeTKM(gFirmaGUID, ZagID, TKM)
+            JednosmjerniPoziv(Sub() client.RobniDokumenti_UbacivanjeTKM(gFirmaGUID, ZagID, TKM))
             client.Close()
         Catch ex As Exception
             client.Abort()

@@ -24,4 +24,13 @@ Partial Module modPomocneFunkcije
         Return dt
     End Function
 
+    ''' <summary>
+    ''' Makes a one-way service call from a pool thread and waits for it, its own exception rethrown. Under Mono
+    ''' the HTTP client, started on a window's thread, now and then posts its completion to that thread's
+    ''' synchronization context, which the waiting call blocks: the call then waited out its send timeout.
+    ''' </summary>
+    Friend Sub JednosmjerniPoziv(ByVal poziv As Action)
+        Threading.Tasks.Task.Run(poziv).GetAwaiter().GetResult()
+    End Sub
+
 End Module
