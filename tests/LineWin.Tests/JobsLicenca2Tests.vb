@@ -1,0 +1,116 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports LineWin
+
+' More jobs that the program changes only under a licence option, run behind it: each test grants its option itself
+' (modMain's set of options, as JobsLicencaTests) and takes it back; the main window opens the job, the stand-in cloud
+' server answers it from what was kept (the goods tests' seed, JobsUpitiTests.Podaci).
+Public Class JobsLicenca2Tests
+    Implements IDisposable
+
+    Private server As CloudServer.Server
+    Private ReadOnly folder As String
+
+    Public Sub New()
+        Prijavi()
+        folder = JobsUpitiTests.Podaci()
+        ' A1's price in each warehouse keeps a minimum margin of 30 %; A2's none.
+        Pisi("SkladCijene_Stream", Tabela("tblSkladCijene", {"SKC_SKLADISTE", "SKC_SIFRA", "SKC_NC", "SKC_CIJENABEZ", "SKC_CIJENASA", "SKC_AKTIVNO", "SKC_WEB_IDE", "SKC_MINMARZA"},
+                                          (From s In {1, 2, 3, 4} From a In {({"A1", "1.00", "1.71", "2.00", "30"}), ({"A2", "2.00", "2.50", "3.00", "0"})}
+                                           Select New Object() {s, a(0), a(1), a(2), a(3), "true", "true", a(4)}).ToArray()))
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, folder, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+        GL_ROBNO = 1 : GL_PRO = 1
+        JobsUpitiTests.Ucitaj()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        server.Stop()
+        GL_ROBNO = 0 : GL_PRO = 0
+    End Sub
+
+    Private Sub Pisi(ByVal porodica As String, ParamArray tabele As DataTable())
+        Dim ds As New DataSet(porodica)
+        ds.Tables.AddRange(tabele)
+        ds.WriteXml(Path.Combine(folder, porodica & ".xml"), XmlWriteMode.IgnoreSchema)
+    End Sub
+
+    Private Shared Function Tabela(ByVal ime As String, ByVal kolone As String(), ParamArray redovi As Object()()) As DataTable
+        Dim t As New DataTable(ime)
+        For Each k In kolone
+            t.Columns.Add(k)
+        Next
+        For Each r In redovi
+            t.Rows.Add(r)
+        Next
+        Return t
+    End Function
+
+    ''' <summary>Runs the job with the licence options granted (as the licence server's answer would), then takes them back.</summary>
+    Private Shared Sub SaLicencom(ByVal opcije As String(), ByVal posao As Action)
+        Dim skup = CType(GetType(MainForm).Assembly.GetType("LineWin.modMain").GetField("mLicenceOpcije", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), HashSet(Of String))
+        Dim dodane = opcije.Where(Function(o) skup.Add(o)).ToList()
+        Try
+            posao()
+        Finally
+            For Each o In dodane
+                skup.Remove(o)
+            Next
+        End Try
+    End Sub
+
+    Private Shared Function Ucitaj(Of T As Form)(ByVal forma As T) As T
+        GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(forma, New Object() {EventArgs.Empty})
+        Return forma
+    End Function
+
+    ''' <summary>A field as a person fills it: the text, then leaving the field (Validating, Validated); gives the messages it closed.</summary>
+    Private Shared Function Unesi(ByVal polje As Control, ByVal tekst As String) As Integer
+        polje.Text = tekst
+        Dim e As New System.ComponentModel.CancelEventArgs()
+        Return ZatvoriPoruke(Sub()
+                                 GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(polje, New Object() {e})
+                                 If Not e.Cancel Then GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(polje, New Object() {EventArgs.Empty})
+                             End Sub)
+    End Function
+
+    ' PRIBEZA, MABO, Quararix: a calculation's new line (VP Kalkulacije) skips the expiry date when tabbing (Quararix); the
+    ' article's invoice price comes from its price list's purchase price (PRIBEZA: A1 1.00, A2 2.00); A1's VPC under its price
+    ' list's minimum margin of 30 % (1.10) is raised to it (MABO: 1.30), A2's (no minimum) stays at 2.10; the lines are kept so.
+    <Fact>
+    Public Sub CalculationLineTakesThePriceListsPurchasePriceAndMinimumMargin()
+        SaLicencom({"PRIBEZA", "MABO", "Quararix"},
+            Sub()
+                Using f As New MainForm
+                    Dim h = f.Handle
+                    Dim k = Ucitaj(Otvori(Of KalkulacijeForm)(f, f.rpVP, f.btnVPKalkulacije))
+                    Assert.True(SacekajDok(Function() k.GCZag.DataSource IsNot Nothing))
+                    Klik(k.btnNovoZaglavlje)
+                    Unesi(k.txtDobavljac, "D1") : Unesi(k.txtKontoPar, "4320") : Unesi(k.txtKontoUlazniPDV, "2700") : Unesi(k.txtFakturaDobav, "F-1")
+                    k.txtBroj.Text = "1"
+                    k.deDatumFaktura.EditValue = Today
+                    k.ceNetoFaktVrijednostEUR.EditValue = 10D
+                    Assert.Equal(0, ZatvoriPoruke(Sub() Klik(k.btnSnimiZag)))
+                    Assert.True(SacekajDok(Function() k.GVZag.RowCount = 1 AndAlso CInt(k.GVZag.GetFocusedRowCellValue(k.colRMZ_ID)) > 0))
+                    ZatvoriPoruke(Sub() Klik(k.btnNovaStavka))
+                    Assert.False(k.deRokTrajanjaA.TabStop)
+                    For Each s In {({"A1", 1D, 1.1D, 1.3D}), ({"A2", 2D, 2.1D, 2.1D})}
+                        Unesi(k.txtSifraA, s(0))
+                        Assert.Equal(CDec(s(1)), CDec(k.ceFCA.EditValue))
+                        k.ceKolicinaA.EditValue = 5D
+                        Unesi(k.ceKolicinaA, "5")
+                        k.ceVPCA.EditValue = s(2)
+                        Unesi(k.ceVPCA, CStr(s(2)))
+                        Assert.Equal(CDec(s(3)), CDec(k.ceVPCA.EditValue))
+                        Assert.Equal(0, ZatvoriPoruke(Sub() Klik(k.btnSnimiSta)))
+                    Next
+                    Assert.True(SacekajDok(Function() k.GVSta.RowCount = 2))
+                    Assert.True(SacekajStavke(k.GVSta))
+                    Assert.Equal({1.3D, 2.1D}, Enumerable.Range(0, 2).Select(Function(i) CDec(k.GVSta.GetRowCellValue(i, "RMS_VPC"))).OrderBy(Function(x) x).ToArray())
+                    ZatvoriPoruke(Sub() Klik(k.btnOtkaziSta))
+                    ZatvoriPoruke(Sub() k.Close())
+                End Using
+            End Sub)
+    End Sub
+End Class
