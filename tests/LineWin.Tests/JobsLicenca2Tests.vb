@@ -113,4 +113,46 @@ Public Class JobsLicenca2Tests
                 End Using
             End Sub)
     End Sub
+
+    ' ZENDELOR: the journal's extended entry (GK Unos podataka -> new extended, GKSingleForm's Flex field) offers the
+    ' periods 16 .. 01; an order of two lines (2020 debit, 6110 credit) given Flex "05" keeps it with each line; a line with
+    ' no account is refused.
+    <Fact>
+    Public Sub ExtendedJournalEntryOffersTheFlexPeriodsAndKeepsTheChosenOne()
+        JobsGKTests.SifreZaNalog()
+        classGKDnevni.cachoGKMaster_CreateStructure()
+        SaLicencom({"ZENDELOR"},
+            Sub()
+                Using f As New MainForm
+                    Dim h = f.Handle
+                    Dim d = Ucitaj(Otvori(Of GKDnevniForm)(f, f.rpGK, f.GKUnosPodataka))
+                    JobsStalnaTests.KlikStavke(d.btnNoviProsireni)
+                    Dim s = Ucitaj(f.MdiChildren.OfType(Of GKSingleForm)().Single())
+                    Assert.Equal("Flex", s.lblFlex.Text)
+                    Assert.Equal(Enumerable.Range(1, 16).Reverse().Select(Function(i) i.ToString("00")).ToArray(), s.MRUGalrania1.Properties.Items.Cast(Of Object)().Select(Function(x) CStr(x)).ToArray())
+                    s.LookUpVN.EditValue = "10"
+                    JobsGKExportTests.Potvrdi(s.LookUpVN)
+                    s.txtBrojNaloga.Text = "1"
+                    s.deDatumNaloga.EditValue = New Date(Now.Year, 3, 15)
+                    For Each stavka In {({"2020", "100", "0"}), ({"6110", "0", "100"})}
+                        Unesi(s.txtKonto, stavka(0))
+                        s.txtDokument.Text = "IZV-7"
+                        s.deDatumDok.EditValue = New Date(Now.Year, 3, 15)
+                        s.MruOpisKnjizenja.Text = "Izvod 7"
+                        s.ceDuguje.EditValue = CDec(stavka(1))
+                        s.cePotrazuje.EditValue = CDec(stavka(2))
+                        s.MRUGalrania1.EditValue = s.MRUGalrania1.Properties.Items(11)
+                        Assert.Equal(0, ZatvoriPoruke(Sub() Klik(s.btnSnimi)))
+                        Sacekaj(5)
+                    Next
+                    s.txtKonto.Text = ""
+                    s.ceDuguje.EditValue = 50D
+                    Assert.Equal(1, ZatvoriPoruke(Sub() Klik(s.btnSnimi)))
+                    s.Close()
+                    d.Close()
+                End Using
+                Dim linije = classGKDnevni.PopulateGrid("10", "000001", CShort(Now.Year), 0).Rows.Cast(Of DataRow)().Where(Function(r) CStr(r("GKM_VN")) = "10").ToList()
+                Assert.Equal({"2020|05", "6110|05"}, linije.Select(Function(r) CStr(r("GKM_KONTO")) & "|" & CStr(r("GKM_GALRANIA"))).OrderBy(Function(x) x).ToArray())
+            End Sub)
+    End Sub
 End Class
