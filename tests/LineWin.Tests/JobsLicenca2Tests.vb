@@ -75,6 +75,24 @@ Public Class JobsLicenca2Tests
                              End Sub)
     End Function
 
+    ''' <summary>The rows (texts by row, left to right) of the preview the command opens (JobsLicencaTests' reading).</summary>
+    Private Shared Function Ispisano(ByVal komanda As Action) As List(Of String())
+        Dim prije = Application.OpenForms.Cast(Of Form)().ToList()
+        Assert.Equal(0, ZatvoriPoruke(komanda))
+        Dim p = Application.OpenForms.Cast(Of Form)().Single(Function(x) Not prije.Contains(x))
+        Dim svi = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance
+        Dim pogled = p.Controls.Cast(Of Control)().Single(Function(c) c.GetType().Name = "PagesView")
+        Dim ps = pogled.GetType().GetField("_ps", svi).GetValue(pogled)
+        Dim stavke As New List(Of Object)
+        For Each strana In CType(ps.GetType().GetProperty("Document", svi).GetValue(ps), IEnumerable)
+            stavke.AddRange(CType(strana.GetType().GetField("Items", svi).GetValue(strana), IEnumerable).Cast(Of Object)())
+        Next
+        p.Close()
+        Dim polje = Function(o As Object, ime As String) o.GetType().GetField(ime, svi).GetValue(o)
+        Return stavke.Where(Function(i) CInt(polje(i, "RowKey")) >= 0 AndAlso polje(i, "Text") IsNot Nothing).GroupBy(Function(i) CInt(polje(i, "RowKey"))).
+            Select(Function(g) g.OrderBy(Function(i) CType(polje(i, "Bounds"), Drawing.RectangleF).X).Select(Function(i) CStr(polje(i, "Text")).Trim()).ToArray()).ToList()
+    End Function
+
     ' PRIBEZA, MABO, Quararix: a calculation's new line (VP Kalkulacije) skips the expiry date when tabbing (Quararix); the
     ' article's invoice price comes from its price list's purchase price (PRIBEZA: A1 1.00, A2 2.00); A1's VPC under its price
     ' list's minimum margin of 30 % (1.10) is raised to it (MABO: 1.30), A2's (no minimum) stays at 2.10; the lines are kept so.
@@ -153,6 +171,39 @@ Public Class JobsLicenca2Tests
                 End Using
                 Dim linije = classGKDnevni.PopulateGrid("10", "000001", CShort(Now.Year), 0).Rows.Cast(Of DataRow)().Where(Function(r) CStr(r("GKM_VN")) = "10").ToList()
                 Assert.Equal({"2020|05", "6110|05"}, linije.Select(Function(r) CStr(r("GKM_KONTO")) & "|" & CStr(r("GKM_GALRANIA"))).OrderBy(Function(x) x).ToArray())
+            End Sub)
+    End Sub
+
+    ' ZENDELOR: a supplier order's prints (VP Narudzbe dobavljaca, an order of A1 x 4 and A2 x 6; Print: RMNarudzbeDOB,
+    ' Standard: RMNarudzbeDOB_STD) head the code column "code/ACC code" and the contract's number and date in plain words, and
+    ' the net value (709) in place of the currency (710).
+    <Fact>
+    Public Sub SupplierOrderPrintsUnderZENDELOR()
+        SaLicencom({"ZENDELOR"},
+            Sub()
+                Using f As New MainForm
+                    Dim h = f.Handle
+                    Dim nar = JobsNarudzbeTests.Dobavljaca(f, f.rpVP, f.btnVPNaruzbeDobavljaca)
+                    Klik(nar.btnNovoZaglavlje)
+                    Unesi(nar.txtDobavljac, "D1")
+                    nar.LookUpSkladista.EditValue = 1
+                    Assert.Equal(0, ZatvoriPoruke(Sub() Klik(nar.btnSnimiZag)))
+                    Assert.True(SacekajDok(Function() nar.GVZag.RowCount = 1 AndAlso CInt(nar.GVZag.GetFocusedRowCellValue(nar.colRMZ_ID)) > 0))
+                    For Each st In {({"A1", 4D}), ({"A2", 6D})}
+                        Klik(nar.btnNovaStavka)
+                        Unesi(nar.txtSifra, CStr(st(0)))
+                        nar.ceKolicina.EditValue = st(1)
+                        Unesi(nar.ceKolicina, CStr(st(1)))
+                        Assert.Equal(0, ZatvoriPoruke(Sub() Klik(nar.btnSnimiSta)))
+                    Next
+                    Assert.True(SacekajDok(Function() nar.GVSta.RowCount = 2 AndAlso Enumerable.Range(0, 2).All(Function(i) CInt(nar.GVSta.GetRowCellValue(i, nar.colRMS_ID)) > 0)))
+                    Dim ispis = Ispisano(Sub() Klik(nar.btnPrint)).SelectMany(Function(r) r).ToList()
+                    Assert.True({"181/ACC code", "Broj ugovora:", "Datum ugovora:", "709"}.All(Function(t) ispis.Contains(t)))
+                    Assert.DoesNotContain("710", ispis)
+                    Dim standard = Ispisano(Sub() JobsStalnaTests.KlikStavke(nar.btnPrintStandard)).SelectMany(Function(r) r).ToList()
+                    Assert.True({"181/ACC code", "Broj ugovora:", "Datum ugovora:", "709"}.All(Function(t) standard.Contains(t)))
+                    ZatvoriPoruke(Sub() nar.Close())
+                End Using
             End Sub)
     End Sub
 End Class
