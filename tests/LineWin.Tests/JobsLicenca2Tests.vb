@@ -206,4 +206,28 @@ Public Class JobsLicenca2Tests
                 End Using
             End Sub)
     End Sub
+
+    ' ZENDELOR: the customers' contracts (Alati -> Ugovori kupci) call the item note "LOT" and offer the IQVIA export, which
+    ' opens the export's period screen (UpitnaDatumiForm 3000).
+    <Fact>
+    Public Sub ContractsOfferTheIQVIAExportUnderZENDELOR()
+        SaLicencom({"ZENDELOR"},
+            Sub()
+                Using f As New MainForm
+                    Dim h = f.Handle
+                    Dim u = Otvori(Of UgovoriTenderiForm)(f, f.rpALATI, f.ALUgovoriKupci)
+                    Dim hu = u.Handle
+                    Ucitaj(u)
+                    Assert.True(SacekajDok(Function() TypeOf u.GCZag.DataSource Is DataTable))
+                    Assert.Equal("LOT", u.colUGS_NAPOMENA.Caption)
+                    Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Always, u.btnExportIQVIA.Visibility)
+                    JobsStalnaTests.KlikStavke(u.btnExportIQVIA)
+                    Dim e = Ucitaj(f.MdiChildren.OfType(Of UpitnaDatumiForm)().Single())
+                    Assert.Equal("Export IQVIA", e.Text)
+                    Assert.Equal("Export", e.btnPrintaj.Text)
+                    e.Close()
+                    u.Close()
+                End Using
+            End Sub)
+    End Sub
 End Class
