@@ -17,6 +17,9 @@ Imports System.IO
 ' The volunteers' ledger order's PelriTec variants (VolonteriForm, SolreRel VOL_FinNalog_PelriTec, _Prijenos): the first
 ' is the order VOL_FinNalog makes (Stalna.vb); the transfer moves each worker's obligations of the header (the accounts
 ' VZ_OB_* credited there) onto the transit account sent (PrelazniKonto) in an unposted order of its kind.
+' The price list of active prices only (CjenovnikSamoAktivni: classCjenovnik, CloudRefreshStream
+' Refresh_SkladCijene_Stream_Aktivni): the kept prices (SkladCijene_Stream) whose SKC_AKTIVNO is set; the price list's
+' option 3 adds the inactive ones of the warehouse sent as Tip (Refresh_SkladCijene_Stream_Neaktivni).
 Partial Public Class Store
 
     ''' <summary>The answer of these jobs, or Nothing for any other operation.</summary>
@@ -28,9 +31,23 @@ Partial Public Class Store
             Case "VOL_FinNalog_PelriTec" : Return VolonterskiNalog(firma, ulaz)
             Case "VOL_FinNalog_PelriTec_Prijenos" : Return PrijenosVolontera(firma, ulaz)
             Case "UCD_PrintUlazSpedicija" : Return New Dictionary(Of String, Object) From {{"", PoCarinskimTarifama(firma, CInt(ulaz("ZagID")), op.Name)}}
+            Case "Refresh_SkladCijene_Stream_Aktivni", "Refresh_SkladCijene_Stream_Neaktivni" : Return Procitano(op, ulaz, Cijene(firma, op.Name.EndsWith("_Neaktivni"), ulaz("Tip")))
             Case "Report_UCD_EvidencijaMaterijala", "Report_UCD_RazduzniList" : Return New Dictionary(Of String, Object) From {{"", PoCarinskimTarifama(firma, CInt(ulaz("ID")), op.Name)}, {"sMessage", ""}}
         End Select
         Return Nothing
+    End Function
+
+    ''' <summary>The kept prices: the active ones, or the inactive ones of the warehouse.</summary>
+    Private Function Cijene(firma As String, neaktivne As Boolean, skladiste As Object) As DataSet
+        SyncLock _lock
+            Dim kopija = Kept(firma, "SkladCijene_Stream", False).Copy()
+            Dim aktivna = Function(r As DataRow) {"true", "1"}.Contains(Convert.ToString(r("SKC_AKTIVNO")).ToLower())
+            For Each r In kopija.Tables(0).Rows.Cast(Of DataRow)().Where(Function(x) If(neaktivne, aktivna(x) OrElse Convert.ToString(x("SKC_SKLADISTE")) <> Convert.ToString(skladiste), Not aktivna(x))).ToList()
+                r.Delete()
+            Next
+            kopija.AcceptChanges()
+            Return kopija
+        End SyncLock
     End Function
 
     Private Function Statistika(firma As String, knjizeno As Integer, predracuni As Boolean, vrstaSkladista As Integer) As DataSet
