@@ -1,4 +1,4 @@
-Imports System.IO
+﻿Imports System.IO
 
 ' Stand-in cloud server: the answers of jobs that the program opens only under a licence option (the licence itself is
 ' always refused here; a test grants its option).
@@ -20,6 +20,10 @@ Imports System.IO
 ' The price list of active prices only (CjenovnikSamoAktivni: classCjenovnik, CloudRefreshStream
 ' Refresh_SkladCijene_Stream_Aktivni): the kept prices (SkladCijene_Stream) whose SKC_AKTIVNO is set; the price list's
 ' option 3 adds the inactive ones of the warehouse sent as Tip (Refresh_SkladCijene_Stream_Neaktivni).
+' The stock by expiry (RMRokUpitna, FEFO only under CyteRen; CloudRMServisi4 Rok_Report, table RobnoTablica): each line of
+' the kept goods documents with an expiry (RMS_ROK), of the partner (Kupac) and article sent (all when empty), FEFO up to
+' the day sent (RokFefo, yyyy-MM-dd; all when empty), the K method up to RokkMetod: what is left of it (in less out), with
+' the document's partner's and recipient's names and the article's catalogue number, name and unit.
 Partial Public Class Store
 
     ''' <summary>The answer of these jobs, or Nothing for any other operation.</summary>
@@ -32,9 +36,33 @@ Partial Public Class Store
             Case "VOL_FinNalog_PelriTec_Prijenos" : Return PrijenosVolontera(firma, ulaz)
             Case "UCD_PrintUlazSpedicija" : Return New Dictionary(Of String, Object) From {{"", PoCarinskimTarifama(firma, CInt(ulaz("ZagID")), op.Name)}}
             Case "Refresh_SkladCijene_Stream_Aktivni", "Refresh_SkladCijene_Stream_Neaktivni" : Return Procitano(op, ulaz, Cijene(firma, op.Name.EndsWith("_Neaktivni"), ulaz("Tip")))
+            Case "Rok_Report" : Return New Dictionary(Of String, Object) From {{"", Rokovi(firma, Convert.ToString(ulaz("Kupac")), Convert.ToString(ulaz("Sifra")), If(CInt(ulaz("Metod")) = 0, Convert.ToString(ulaz("RokFefo")), CDate(ulaz("RokkMetod")).ToString("yyyy-MM-dd")))}, {"sMessage", ""}}
             Case "Report_UCD_EvidencijaMaterijala", "Report_UCD_RazduzniList" : Return New Dictionary(Of String, Object) From {{"", PoCarinskimTarifama(firma, CInt(ulaz("ID")), op.Name)}, {"sMessage", ""}}
         End Select
         Return Nothing
+    End Function
+
+    Private Function Rokovi(firma As String, partner As String, sifra As String, doRoka As String) As DataSet
+        Dim t As New DataTable("RobnoTablica")
+        For Each k In {"PARTNER", "PRIMALAC", "SIFRA", "KATBR", "NAZIV", "JM", "DOK", "DATDOK", "KOL", "ROK"}
+            t.Columns.Add(k, If(k = "DATDOK" OrElse k = "ROK", GetType(Date), If(k = "KOL", GetType(Decimal), GetType(String))))
+        Next
+        SyncLock _lock
+            Dim robno = Kept(firma, "Robno", True)
+            Dim zaglavlja = RobnaTabela(robno, "tblRMZag").Rows.Cast(Of DataRow)().ToDictionary(Function(z) Convert.ToString(z("RMZ_ID")))
+            Dim broj = Function(r As DataRow, k As String) If(r.Table.Columns.Contains(k) AndAlso Convert.ToString(r(k)) <> "", Convert.ToDecimal(r(k), Globalization.CultureInfo.InvariantCulture), 0D)
+            For Each r As DataRow In RobnaTabela(robno, "tblRMSta").Rows
+                Dim z As DataRow = Nothing
+                If Tekst(r, "RMS_ROK") = "" OrElse Not zaglavlja.TryGetValue(Tekst(r, "RMZ_ID"), z) Then Continue For
+                Dim rok = CDate(r("RMS_ROK")).Date
+                If (partner <> "" AndAlso Tekst(z, "RMZ_PARTNER") <> partner) OrElse (sifra <> "" AndAlso Tekst(r, "RMS_SIFRA") <> sifra) OrElse (doRoka <> "" AndAlso rok > CDate(doRoka)) Then Continue For
+                Dim a = Red(firma, "Artikli", "ART_SIFRA", r("RMS_SIFRA"))
+                t.Rows.Add(NazivPartnera(firma, Tekst(z, "RMZ_PARTNER")), NazivPartnera(firma, Tekst(z, "RMZ_PRIMALAC")), Tekst(r, "RMS_SIFRA"), Tekst(a, "ART_KATBR"), Tekst(a, "ART_NAZIV"), Tekst(a, "ART_JM"),
+                           Tekst(z, "RMZ_DOK"), If(Tekst(z, "RMZ_DATDOK") = "", CObj(DBNull.Value), CDate(z("RMZ_DATDOK"))), broj(r, "RMS_ULAZ") - broj(r, "RMS_IZLAZ"), rok)
+            Next
+        End SyncLock
+        Dim ds As New DataSet("Izvjestaji1") : ds.Tables.Add(t)
+        Return ds
     End Function
 
     ''' <summary>The kept prices: the active ones, or the inactive ones of the warehouse.</summary>

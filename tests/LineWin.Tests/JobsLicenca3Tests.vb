@@ -259,4 +259,44 @@ Public Class JobsLicenca3Tests
                        End Using
                    End Sub, "CyteRen")
     End Sub
+    ' CyteRen: the stock by expiry (VP -> Rok, RMRokUpitna) offers FEFO only. D1's receipt with A1 (10, expiring in 10 days)
+    ' and A2 (20, in 60 days), 4 of A1 taken out: up to 30 days from now the print lists A1's 6 left; an article with no
+    ' line lists nothing.
+    <Fact>
+    Public Sub StockByExpiryOffersOnlyFefoUnderCyteRen()
+        Dim ds As New DataSet("Robno")
+        Dim z = ds.Tables.Add("tblRMZag"), st = ds.Tables.Add("tblRMSta")
+        For Each k In {"RMZ_ID", "RMZ_VD", "RMZ_SKLADISTE", "RMZ_DOK", "RMZ_DATDOK", "RMZ_PARTNER"}
+            z.Columns.Add(k)
+        Next
+        For Each k In {"RMS_ID", "RMZ_ID", "RMS_SIFRA", "RMS_ULAZ", "RMS_IZLAZ", "RMS_ROK"}
+            st.Columns.Add(k)
+        Next
+        z.Rows.Add(1, 61, 1, "1", Today.ToString("yyyy-MM-dd"), "D1")
+        st.Rows.Add(2, 1, "A1", 10, 4, Today.AddDays(10).ToString("yyyy-MM-dd"))
+        st.Rows.Add(3, 1, "A2", 20, 0, Today.AddDays(60).ToString("yyyy-MM-dd"))
+        ds.WriteXml(Path.Combine(folder, "Robno.xml"), XmlWriteMode.IgnoreSchema)
+        Pokreni()
+        JobsUpitiTests.Ucitaj()
+        Dim ispisano = Function(komanda As Action) CType(GetType(JobsLicencaTests).GetMethod("Ispisano", BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, {komanda}), List(Of String()))
+        Dim robno = GL_ROBNO
+        GL_ROBNO = 1
+        Try
+            SaLicencom(Sub()
+                           Using f As New MainForm
+                               Dim h = f.Handle
+                               Dim u = JobsAlatiTests.Pokreni(Of RMRokUpitna)(f, f.rpVP, f.btnVPRok)
+                               Assert.Equal(1, u.rgSintAnalitika.Properties.Items.Count)
+                               u.deRok.EditValue = Today.AddDays(30)
+                               Dim redovi = ispisano(Sub() Klik(u.btnPrintaj))
+                               Assert.Contains("6.00", Assert.Single(redovi, Function(r) r.Contains("A1") OrElse r.Contains("A2")))
+                               u.txtSifra.Text = "U1"
+                               Assert.DoesNotContain(ispisano(Sub() Klik(u.btnPrintaj)), Function(r) r.Contains("A1"))
+                               u.Close()
+                           End Using
+                       End Sub, "CyteRen")
+        Finally
+            GL_ROBNO = robno
+        End Try
+    End Sub
 End Class

@@ -289,8 +289,8 @@ Public Class JobsNarudzbe3Tests
                                                                             End Sub)
     End Sub
 
-    ' The PRO page's report items whose report the stand-in does not compute (their services' answers are named nowhere in
-    ' the program) open their screen for the page: FZO (every warehouse, all ticked) and the expiry dates.
+    ' The PRO page's FZO item, whose report the stand-in does not compute (its service's answer is named nowhere in the
+    ' program), opens its screen for the page (every warehouse, all ticked); so does the expiry dates' item.
     <Fact>
     Public Sub OtherReportItemsOfTheProductionPageOpenTheirScreen()
         Upit(Of UpitnaFZOForm)(Function(f) f.btnPROFZO, Sub(u)
