@@ -280,12 +280,13 @@ Partial Public Class POSForm
 
     Private razmakVertikalni As Integer
 
-    Private chkZbirna As CheckEdit
+    ' Made with the form: no code of the tree places it or txtBFStorna, and parking a receipt (RacunUMemorijuProc) clears both.
+    Private chkZbirna As New CheckEdit
     Private chkPrintA4 As CheckEdit
     Private chkKaoPredracun As CheckEdit
 
     Private lblBFStorna As DevExpress.XtraEditors.LabelControl
-    Private txtBFStorna As DevExpress.XtraEditors.TextEdit
+    Private txtBFStorna As New DevExpress.XtraEditors.TextEdit
 
     Private zingThreadSlanjeStavki As System.Threading.Thread
 

@@ -1,0 +1,90 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports LineWin
+Imports Microsoft.Win32
+
+' The retail and POS jobs that a licence option changes, run behind it: the stand-in licence server refuses, so each test
+' grants its option itself (modMain's set of options) and takes it back; the main window opens the job, the stand-in cloud
+' server (stubs/CloudServer) keeps what was saved. The till's seed is JobsPOSTests' (store 2, till 1, A1 2.00, A2 1.00).
+Public Class JobsLicenca5Tests
+    Implements IDisposable
+
+    Private Const Kljuc As String = "Software\lorneTra\LineWin"
+    Private ReadOnly server As CloudServer.Server
+    Private ReadOnly staroPRO As Short
+
+    Public Sub New()
+        Prijavi()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, JobsPOSTests.Podaci(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+        staroPRO = GL_PRO
+        GL_PRO = 1
+        Using rk = Registry.CurrentUser.CreateSubKey(Kljuc)
+            rk.SetValue("ELPOSProdavnica", "2")
+            rk.SetValue("ELPOSKasa", "1")
+        End Using
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        GL_PRO = staroPRO
+        Registry.CurrentUser.OpenSubKey(Kljuc, True)?.DeleteValue("ELPOSProdavnica", False)
+        Registry.CurrentUser.OpenSubKey(Kljuc, True)?.DeleteValue("ELPOSKasa", False)
+        server.Stop()
+    End Sub
+
+    ''' <summary>Runs the job with the licence option granted (as the licence server's answer would), then takes it back.</summary>
+    Private Shared Sub SaLicencom(ByVal opcija As String, ByVal posao As Action)
+        Dim opcije = CType(GetType(MainForm).Assembly.GetType("LineWin.modMain").GetField("mLicenceOpcije", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), HashSet(Of String))
+        Dim imala = opcije.Contains(opcija)
+        opcije.Add(opcija)
+        Try
+            posao()
+        Finally
+            If Not imala Then opcije.Remove(opcija)
+        End Try
+    End Sub
+
+    ''' <summary>A bar command of the till as a person presses it (the stand-in bar item raises its ItemClick).</summary>
+    Private Shared Sub Pritisni(ByVal stavka As DevExpress.XtraBars.BarItem)
+        stavka.GetType().GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(stavka, New Object() {Nothing})
+    End Sub
+
+    ' PotrosackeKartice, LoyaltyTabCO: MP "POS kasa", milk and two breads parked (U memoriju): the till is empty and its card
+    ' button is the consumers' club's (rosy brown; with LoyaltyTabCO too, alice blue); taking the receipt back with one open
+    ' is refused, with the till empty it brings the two lines back. Without the options the button is the cashback card's.
+    <Fact>
+    Public Sub ParkedReceiptComesBackAndTheCardButtonFollowsTheLoyaltyLicences()
+        Assert.Equal(0, ZatvoriPoruke(Sub()
+                                          JobsPOSTests.Ucitaj()
+                                          InicijalizacijaPosKase()
+                                      End Sub))
+        Using f As New MainForm
+            Dim kasa = Otvori(Of POSForm)(f, f.rpMP, f.btnMPPOS)
+            Assert.Equal(0, ZatvoriPoruke(Sub() JobsPOSTests.Ucitana(kasa)))
+            GetType(Control).GetMethod("OnGotFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(kasa.txtSifra, New Object() {EventArgs.Empty})
+            Dim stavke = Function() CType(kasa.GCC.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("RMS_SIFRA")) & "|" & CDec(r("RMS_IZLAZ")).ToString("0")).ToArray()
+            JobsPOSTests.Unesi(kasa.txtSifra, "A1")
+            kasa.ceKolicina.EditValue = 2D
+            JobsPOSTests.Unesi(kasa.txtSifra, "A2")
+            Assert.Equal(1, ZatvoriPoruke(Sub() Pritisni(kasa.btnIzMemorije)))
+            SaLicencom("PotrosackeKartice",
+                Sub()
+                    Assert.Equal(0, ZatvoriPoruke(Sub() Pritisni(kasa.btnUMemoriju)))
+                    Assert.Empty(stavke())
+                    Assert.Equal({"Klub Potrošača", "RosyBrown"}, {kasa.btnLyonessReminder.Text, kasa.btnLyonessReminder.Appearance.BackColor.Name})
+                    Assert.Equal(0, ZatvoriPoruke(Sub() Pritisni(kasa.btnIzMemorije)))
+                    Assert.Equal({"A1|1", "A2|2"}, stavke())
+                    Assert.Equal(FormatNumber(4D, 2), kasa.lblZbir.Text)
+                    SaLicencom("LoyaltyTabCO", Sub() Pritisni(kasa.btnUMemoriju))
+                    Assert.Equal({"Klub Potrošača", "AliceBlue"}, {kasa.btnLyonessReminder.Text, kasa.btnLyonessReminder.Appearance.BackColor.Name})
+                End Sub)
+            Pritisni(kasa.btnIzMemorije)
+            Pritisni(kasa.btnUMemoriju)
+            Assert.Equal({"Cashback Kartica", "White"}, {kasa.btnLyonessReminder.Text, kasa.btnLyonessReminder.Appearance.BackColor.Name})
+            Pritisni(kasa.btnIzMemorije)
+            kasa.Close()
+        End Using
+    End Sub
+
+End Class
