@@ -194,6 +194,7 @@ Partial Public Class Store
         Dim avr = Me.AVR(op, firma, ulaz) : If avr IsNot Nothing Then Return avr ' the accruals and deferrals' list, posting and release (AVR.vb)
         Dim predracun = PredracunFakture(op, firma, ulaz) : If predracun IsNot Nothing Then Return predracun ' an invoice's pro-forma link (PredracunFakture.vb)
         Dim izPredracuna = PredracunKase(op, firma, ulaz) : If izPredracuna IsNot Nothing Then Return izPredracuna ' a till's receipt from a pro-forma (PredracunKase.vb)
+        Dim serijski = SerijskiBrojevi(op, firma, ulaz) : If serijski IsNot Nothing Then Return serijski ' a goods document's serial numbers (SerijskiBrojevi.vb)
         ' The consolidated supplier order made from the customer orders and the supplier order's proposing wizards (Narudzbe.vb).
         Dim zbirne = ZbirneNarudzbe(op, firma, ulaz) : If zbirne IsNot Nothing Then Return zbirne
         Dim izvjestaj2 = Izvjestaji2(op, firma, ulaz) : If izvjestaj2 IsNot Nothing Then Return izvjestaj2 ' The posted orders' lines and the articles' sales (Izvjestaji2.vb).

@@ -11,7 +11,7 @@ Public Class JobsLicenca5Tests
     Implements IDisposable
 
     Private Const Kljuc As String = "Software\lorneTra\LineWin"
-    Private ReadOnly server As CloudServer.Server
+    Private server As CloudServer.Server
     Private ReadOnly staroPRO As Short
 
     Public Sub New()
@@ -85,6 +85,67 @@ Public Class JobsLicenca5Tests
             Pritisni(kasa.btnIzMemorije)
             kasa.Close()
         End Using
+    End Sub
+
+    ' CipeleSlobodno: VP Fakture, an invoice's serial numbers (cm_SerBr -> EvidencijaSerBrForm) after JobsUpitiTests' documents
+    ' (K1's invoice of A1 4 and A2 10 from warehouse 1; no numbers in stock): a typed number not picked from the stock is refused
+    ' without the option; with it S-1 goes on A1's line and S-2 twice on A2's and they are saved; the screen opened again lists
+    ' each line's own.
+    <Fact>
+    Public Sub InvoicesTypedSerialNumbersAreTakenUnderCipeleSlobodno()
+        server.Stop()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, JobsUpitiTests.Podaci(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+        Dim staroRobno = GL_ROBNO
+        GL_ROBNO = 1
+        Try
+            JobsUpitiTests.Ucitaj()
+            JobsUpitiTests.Dokumenti()
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim fak = Otvori(Of FaktureForm)(f, f.rpVP, f.btnVPFakture)
+                Dim hf = fak.Handle
+                JobsPOSTests.Ucitana(fak)
+                Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1))
+                Dim evidencija = Function() As EvidencijaSerBrForm
+                                 fak.cm_SerBr.PerformClick()
+                                 Dim e = f.MdiChildren.OfType(Of EvidencijaSerBrForm)().Single()
+                                 Dim he = e.Handle
+                                 JobsPOSTests.Ucitana(e)
+                                 ' Its lines and its numbers come on two threads, in either order (the numbers show once a line is chosen).
+                                 Assert.True(SacekajDok(Function() e.GVSta.RowCount = 2 AndAlso JobsPOSTests.Polje(Of DataTable)(e, "dtSerBr2") IsNot Nothing))
+                                 Return e
+                             End Function
+                Dim s = evidencija()
+                Dim linija = Sub(sifra As String) s.GVSta.FocusedRowHandle = s.GVSta.LocateByValue(0, s.colRMS_SIFRA, sifra)
+                Dim unesi = Sub(sifra As String, serijski As String, kolicina As Decimal)
+                                linija(sifra)
+                                s.ceSerBrKol.EditValue = kolicina
+                                JobsPOSTests.Unesi(s.txtSerBrSerijski, serijski)
+                                Klik(s.btnSerBrPrenesi)
+                            End Sub
+                Assert.Equal(1, ZatvoriPoruke(Sub() unesi("A1", "S-1", 1D)))
+                Assert.Equal(0, s.gvSerBr2.RowCount)
+                SaLicencom("CipeleSlobodno",
+                    Sub()
+                        Assert.Equal(0, ZatvoriPoruke(Sub()
+                                                          unesi("A1", "S-1", 1D)
+                                                          unesi("A2", "S-2", 2D)
+                                                      End Sub))
+                        Klik(s.btnSnimi)
+                    End Sub)
+                Assert.True(s.IsDisposed)
+                s = evidencija()
+                For Each par In {({"A2", "S-2|2"}), ({"A1", "S-1|1"})}
+                    linija(par(0))
+                    Assert.Equal({par(1)}, Enumerable.Range(0, s.gvSerBr2.RowCount).Select(Function(i) CStr(s.gvSerBr2.GetRowCellValue(i, "SB_SERBR")) & "|" & CDec(s.gvSerBr2.GetRowCellValue(i, "SB_STANJE")).ToString("0")).ToArray())
+                Next
+                s.Close()
+                ZatvoriPoruke(Sub() fak.Close())
+            End Using
+        Finally
+            GL_ROBNO = staroRobno
+        End Try
     End Sub
 
 End Class
