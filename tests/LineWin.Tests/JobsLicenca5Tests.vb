@@ -6,7 +6,8 @@ Imports Microsoft.Win32
 
 ' The retail and POS jobs that a licence option changes, run behind it: the stand-in licence server refuses, so each test
 ' grants its option itself (modMain's set of options) and takes it back; the main window opens the job, the stand-in cloud
-' server (stubs/CloudServer) keeps what was saved. The till's seed is JobsPOSTests' (store 2, till 1, A1 2.00, A2 1.00).
+' server (stubs/CloudServer) keeps what was saved. The till's seed is JobsPOSTests' (store 2, till 1, A1 2.00, A2 1.00), the
+' invoice's JobsUpitiTests'.
 Public Class JobsLicenca5Tests
     Implements IDisposable
 
