@@ -1,0 +1,172 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports LineWin
+
+' The production and goods jobs that change under a licence option (LomPoslova, Braravik, SofaMM), run behind it: the
+' stand-in licence server refuses, so each test grants its option itself (modMain's set of options) and takes it back;
+' the main window opens the job, the stand-in cloud server (stubs/CloudServer) answers it from what was kept. The seed is
+' JobsUpitiTests' (warehouses 1 and 4 wholesale, 2 retail, 3 production, D1, K1, A1 and A2 with their prices).
+Public Class JobsLicenca6Tests
+    Implements IDisposable
+
+    Private server As CloudServer.Server
+    Private ReadOnly folder As String
+    Private ReadOnly glavne As New List(Of MainForm)
+    Private ReadOnly staro As Integer()
+
+    Public Sub New()
+        Prijavi()
+        folder = JobsUpitiTests.Podaci()
+        staro = {GL_ROBNO, GL_PRO}
+        GL_ROBNO = 1 : GL_PRO = 1
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In glavne
+            CType(GetType(MainForm).GetField("cOnLineOffLine", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), classOnlineChack)?.ZaustaviTajmer()
+        Next
+        server?.Stop()
+        GL_ROBNO = staro(0) : GL_PRO = staro(1)
+    End Sub
+
+    ''' <summary>The stand-in server started on the seed folder as it is now (the articles with their replacement codes), the code lists loaded.</summary>
+    Private Sub Pokreni()
+        Dim ds As New DataSet("Artikli")
+        Dim t = ds.Tables.Add("tblArtikli")
+        For Each k In {"ART_SIFRA", "ART_NAZIV", "ART_JM", "ART_GRUPA", "ART_TARIFA", "ART_VRSTA", "ART_AKTIVNO", "ART_POS_PLUKASE", "ART_ZAMJENSKI"}
+            t.Columns.Add(k)
+        Next
+        t.Rows.Add("A1", "Mlijeko", "l", "1", "E", "346", "true", "1", "Z-101") : t.Rows.Add("A2", "Hljeb", "kom", "1", "E", "346", "true", "2", "Z-202")
+        ds.WriteXml(Path.Combine(folder, "Artikli.xml"), XmlWriteMode.IgnoreSchema)
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, folder, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+        JobsUpitiTests.Ucitaj()
+    End Sub
+
+    ''' <summary>Runs the job with the licence option granted (as the licence server's answer would), then takes it back.</summary>
+    Private Shared Sub SaLicencom(ByVal opcija As String, ByVal posao As Action)
+        Dim opcije = CType(GetType(MainForm).Assembly.GetType("LineWin.modMain").GetField("mLicenceOpcije", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), HashSet(Of String))
+        Dim imala = opcije.Contains(opcija)
+        opcije.Add(opcija)
+        Try
+            posao()
+        Finally
+            If Not imala Then opcije.Remove(opcija)
+        End Try
+    End Sub
+
+    ''' <summary>The main window shown as the program starts it for the signed-in user (its start sets the licence, so a test grants its
+    ''' option after it); a field shown only under the licence is then visible.</summary>
+    Private Function Glavna() As MainForm
+        gAutoLoginKorisnik = "admin"
+        gAutoLoginPassword = "admin123"
+        Dim f As New MainForm
+        glavne.Add(f)
+        ZatvoriPoruke(Sub() f.Show())
+        Sacekaj(10)
+        Return f
+    End Function
+
+    Private Shared Function Ucitaj(Of T As Form)(ByVal forma As T) As T
+        GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(forma, New Object() {EventArgs.Empty})
+        Sacekaj(5)
+        Return forma
+    End Function
+
+    ''' <summary>A field as a person fills it: the text, then leaving the field (Validating, Validated).</summary>
+    Private Shared Sub Unesi(ByVal polje As Control, ByVal tekst As String)
+        polje.Text = tekst
+        Dim e As New System.ComponentModel.CancelEventArgs()
+        ZatvoriPoruke(Sub()
+                          GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(polje, New Object() {e})
+                          If Not e.Cancel Then GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(polje, New Object() {EventArgs.Empty})
+                      End Sub)
+    End Sub
+
+    ' LomPoslova: the article's card and simple card (VP) name the article's replacement code in their subtitle, the stock
+    ' list gives it in its column "Zamjenska-Šifra" (A1 Z-101, A2 Z-202).
+    <Fact>
+    Public Sub CardsAndStockListNameTheReplacementCodeUnderLomPoslova()
+        Pokreni()
+        JobsUpitiTests.Dokumenti()
+        SaLicencom("LomPoslova",
+            Sub()
+                Using f As New MainForm
+                    Dim h = f.Handle
+                    For Each stavka In {f.btnVPKarticaArtikla, f.btnVPKarticaArtiklaSimple}
+                        Dim k = Ucitaj(Otvori(Of RMKarticaUpitnaForm)(f, f.rpVP, stavka))
+                        Unesi(k.txtSifra, "A1")
+                        Assert.Contains("[Z-101]", JobsBezMenija2Tests.TekstPregleda(Sub() Klik(k.btnPrintaj)))
+                        ZatvoriPoruke(Sub() k.Close())
+                    Next
+                    Dim l = Ucitaj(Otvori(Of RMLagerUpitnaForm)(f, f.rpVP, f.btnVPLagerLista))
+                    Dim tekst = JobsBezMenija2Tests.TekstPregleda(Sub() Klik(l.btnPrintaj))
+                    Assert.Contains("Zamjenska-Šifra", tekst)
+                    Assert.True(tekst.IndexOf("Z-101") < tekst.IndexOf("Z-202") AndAlso tekst.IndexOf("Z-101") > 0, tekst)
+                    ZatvoriPoruke(Sub() l.Close())
+                End Using
+            End Sub)
+    End Sub
+
+    ''' <summary>The product dialog a work order opens (modal): the code, quantity and labour price typed, then its save.</summary>
+    Private Shared Function Proizvod(ByVal otvori As Action, ByVal sifra As String, ByVal kolicina As Decimal, ByVal cijenaRada As Decimal) As Boolean
+        Dim vidljiva = False
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim d = Application.OpenForms.OfType(Of RadniNalogArtikalForm)().FirstOrDefault()
+                                   If d Is Nothing OrElse Not d.Visible Then Exit Sub
+                                   t.Stop()
+                                   Unesi(d.txtSifra, sifra)
+                                   d.ceKolicinaA.EditValue = kolicina
+                                   vidljiva = d.ceCijenaRada.Visible
+                                   d.ceCijenaRada.EditValue = cijenaRada
+                                   Klik(d.btnSnimi)
+                                   If d.Visible Then d.Close()
+                               End Sub
+            t.Start()
+            otvori()
+            t.Stop()
+        End Using
+        Return vidljiva
+    End Function
+
+    ' LomPoslova: a work order of production warehouse 3 (PRO Radni nalozi) takes its products' labour price (A1 10 at
+    ' 2.5, A2 5 at 1.25) and its material's piece count (A2 3 for A1, 4 pieces); the order read back keeps them.
+    <Fact>
+    Public Sub WorkOrderKeepsTheLabourPriceAndPieceCountUnderLomPoslova()
+        Pokreni()
+        Dim f = Glavna()
+        SaLicencom("LomPoslova",
+            Sub()
+                Dim r = Otvori(Of RadniNalogForm)(f, f.rpPRO, f.btnPRORadniNalozi)
+                Assert.True(JobsProizvodnjaTests.Ucitan(r))
+                ZatvoriPoruke(Sub() Klik(r.btnNovoZaglavlje))
+                r.LookUpSkladistaNa.EditValue = 3S
+                Assert.True(Proizvod(Sub() Klik(r.btnNoviArtikal), "A1", 10D, 2.5D))
+                Assert.True(Proizvod(Sub() Klik(r.btnNoviArtikal), "A2", 5D, 1.25D))
+                r.txtBroj.Text = "1"
+                Assert.True(JobsProizvodnjaTests.Ucitan(r))
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(r.btnSnimiZag)))
+                Assert.True(SacekajDok(Function() r.GVZag.RowCount = 1 AndAlso CInt(r.GVZag.GetFocusedRowCellValue(r.colRMZ_ID)) > 0))
+                Assert.True(SacekajDok(Function() r.LookUpZaSifru.Properties.DataSource IsNot Nothing AndAlso CType(r.LookUpZaSifru.Properties.DataSource, DataTable).Rows.Count = 2))
+                Dim proizvodi = CType(r.LookUpZaSifru.Properties.DataSource, DataTable)
+                Assert.Equal({"A1|2.5", "A2|1.25"}, proizvodi.Rows.Cast(Of DataRow)().Select(Function(p) p("RMS_SIFRA") & "|" & CDec(p("RMS_POS_UDIOZAVODA")).ToString("0.##", Globalization.CultureInfo.InvariantCulture)).OrderBy(Function(x) x).ToArray())
+                ZatvoriPoruke(Sub() Klik(r.btnNovaStavka))
+                Assert.True(r.ceKoeficijentKolicine.Visible)
+                Unesi(r.txtSifra, "A2")
+                r.ceKolicina.EditValue = 3D
+                Unesi(r.ceKolicina, "3")
+                r.ceKoeficijentKolicine.EditValue = 4D
+                r.LookUpZaSifru.EditValue = proizvodi.Select("RMS_SIFRA = 'A1'")(0)("RMS_ID")
+                ZatvoriPoruke(Sub() Klik(r.btnSnimiSta))
+                Assert.True(SacekajDok(Function() r.GVSta.RowCount = 1 AndAlso CInt(r.GVSta.GetRowCellValue(0, "RMS_ID")) > 0))
+                Dim id = CInt(r.GVZag.GetFocusedRowCellValue(r.colRMZ_ID))
+                ZatvoriPoruke(Sub() Klik(r.btnOtkaziSta))
+                Sacekaj(10)
+                ZatvoriPoruke(Sub() r.Close())
+                Dim materijal = classRMSta.PopulateGridStaFakt(id).Rows.Cast(Of DataRow)().Single()
+                Assert.Equal(4D, CDec(materijal("RMS_POS_UDIOZAVODA")))
+            End Sub)
+    End Sub
+End Class
