@@ -63,12 +63,16 @@ Partial Public Class Store
                                                                                             Convert.ToString(zaglavlja(Convert.ToString(x("RMZ_ID")))("RMZ_SKLADISTE")) = Convert.ToString(red("KONTO"))).Sum(Function(x) broj(x, "RMS_ULAZ") - broj(x, "RMS_IZLAZ"))
                 Next
             End SyncLock
+            ' Each line's location (the price list's description, Braravik's sort): Lokacije.
+            Lokacije(firma, t)
+            Poredaj(t, ulaz("xSort"), Function(k) If(k = "SKC_OPIS", "LOKACIJA", IspisnaKolona(k)), "RBR")
             Return New Dictionary(Of String, Object) From {{"", ispis}}
         End If
         ' A goods invoice's print data (PrintFaktura, the delivery note's and warehouse order's): as a service invoice's (IspisFakture),
         ' with what the delivery note reads besides: the line's purchase price and location, the header's way of delivery
-        ' and whether it is free, the article's country of origin.
-        If op.Name = "PrintFaktura" AndAlso op.Contract = "ICloudRM" Then
+        ' and whether it is free, the article's country of origin. The production invoice's print (PrintFaktura_UCD, under
+        ' LomPoslova) is the same with the article's form (ARTIKAL_FORM, not kept here: empty).
+        If (op.Name = "PrintFaktura" OrElse op.Name = "PrintFaktura_UCD") AndAlso op.Contract = "ICloudRM" Then
             Dim ispis = IspisFakture(firma, CInt(ulaz("FazID")))
             Dim t = ispis.Tables("Faktura")
             For Each k In {"NC", "RMZ_ISPORUKA_NACIN", "RMZ_ISPORUKA_BESPLATNA"}
@@ -83,13 +87,15 @@ Partial Public Class Store
                 Dim broj = Function(r As DataRow, k As String) If(r Is Nothing OrElse Not r.Table.Columns.Contains(k) OrElse IsDBNull(r(k)), 0D, Convert.ToDecimal(r(k)))
                 For i = 0 To t.Rows.Count - 1
                     Dim a = artikli.FirstOrDefault(Function(x) Convert.ToString(x("ART_SIFRA")) = Convert.ToString(stavke(i)("RMS_SIFRA")))
-                    t.Rows(i)("NC") = broj(stavke(i), "RMS_NC") : t.Rows(i)("LOKACIJA") = ""
+                    t.Rows(i)("NC") = broj(stavke(i), "RMS_NC")
                     t.Rows(i)("RMZ_ISPORUKA_NACIN") = broj(z, "RMZ_ISPORUKA_NACIN") : t.Rows(i)("RMZ_ISPORUKA_BESPLATNA") = broj(z, "RMZ_ISPORUKA_BESPLATNA")
                     t.Rows(i)("ART_ZEMLJAPORIJEKLA") = If(a IsNot Nothing AndAlso a.Table.Columns.Contains("ART_ZEMLJAPORIJEKLA"), a("ART_ZEMLJAPORIJEKLA"), DBNull.Value)
                 Next
             End SyncLock
-            ' In the sort sent encrypted (IspisListe.vb).
-            Poredaj(t, ulaz("xSortirano"), AddressOf IspisnaKolona, "RBR")
+            Lokacije(firma, t)
+            If op.Name = "PrintFaktura_UCD" Then t.Columns.Add(New DataColumn("ARTIKAL_FORM") With {.DefaultValue = ""})
+            ' In the sort sent encrypted (IspisListe.vb); the price list's description (Braravik's sort) is the location.
+            Poredaj(t, ulaz("xSortirano"), Function(k) If(k = "SKC_OPIS", "LOKACIJA", IspisnaKolona(k)), "RBR")
             Return New Dictionary(Of String, Object) From {{"", ispis}}
         End If
         ' The supplier orders' line wizard (NarudzbeDobavljaca_WizardStavkiByte): the articles of the warehouse's price list
@@ -219,5 +225,17 @@ Partial Public Class Store
         End SyncLock
         Return novi
     End Function
+
+    ''' <summary>Each print row's location (LOKACIJA): the description (SKC_OPIS) of its article (ARTIKAL_SIFRA) in the price list of its warehouse (KONTO).</summary>
+    Private Sub Lokacije(firma As String, t As DataTable)
+        If Not t.Columns.Contains("LOKACIJA") Then t.Columns.Add("LOKACIJA")
+        SyncLock _lock
+            Dim cijene = Redovi(Kept(firma, "SkladCijene_Stream", False))
+            For Each r As DataRow In t.Rows
+                Dim c = cijene.FirstOrDefault(Function(x) Convert.ToString(x("SKC_SKLADISTE")) = Convert.ToString(r("KONTO")) AndAlso Convert.ToString(x("SKC_SIFRA")) = Convert.ToString(r("ARTIKAL_SIFRA")))
+                r("LOKACIJA") = If(c IsNot Nothing AndAlso c.Table.Columns.Contains("SKC_OPIS") AndAlso Not IsDBNull(c("SKC_OPIS")), c("SKC_OPIS"), "")
+            Next
+        End SyncLock
+    End Sub
 
 End Class

@@ -30,14 +30,16 @@ Public Class JobsLicenca6Tests
         GL_ROBNO = staro(0) : GL_PRO = staro(1)
     End Sub
 
-    ''' <summary>The stand-in server started on the seed folder as it is now (the articles with their replacement codes), the code lists loaded.</summary>
+    ''' <summary>The stand-in server started on the seed folder as it is now, the articles with their replacement codes and the TecDoc
+    ''' export's brand, supplier and TecDoc numbers (A3 without its TecDoc number), the code lists loaded.</summary>
     Private Sub Pokreni()
         Dim ds As New DataSet("Artikli")
         Dim t = ds.Tables.Add("tblArtikli")
-        For Each k In {"ART_SIFRA", "ART_NAZIV", "ART_JM", "ART_GRUPA", "ART_TARIFA", "ART_VRSTA", "ART_AKTIVNO", "ART_POS_PLUKASE", "ART_ZAMJENSKI"}
+        For Each k In {"ART_SIFRA", "ART_NAZIV", "ART_JM", "ART_GRUPA", "ART_TARIFA", "ART_VRSTA", "ART_AKTIVNO", "ART_POS_PLUKASE", "ART_ZAMJENSKI", "ART_MARKA", "ART_PROIZVID", "ART_TEKDOK"}
             t.Columns.Add(k)
         Next
-        t.Rows.Add("A1", "Mlijeko", "l", "1", "E", "346", "true", "1", "Z-101") : t.Rows.Add("A2", "Hljeb", "kom", "1", "E", "346", "true", "2", "Z-202")
+        t.Rows.Add("A1", "Mlijeko", "l", "1", "E", "346", "true", "1", "Z-101", "M-1", "P1", "T-1") : t.Rows.Add("A2", "Hljeb", "kom", "1", "E", "346", "true", "2", "Z-202", "M-2", "P1", "T-2")
+        t.Rows.Add("A3", "Sol", "kg", "1", "E", "346", "true", "5", "", "M-3", "P1", "")
         ds.WriteXml(Path.Combine(folder, "Artikli.xml"), XmlWriteMode.IgnoreSchema)
         server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, folder, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
         server.Start()
@@ -167,6 +169,98 @@ Public Class JobsLicenca6Tests
                 ZatvoriPoruke(Sub() r.Close())
                 Dim materijal = classRMSta.PopulateGridStaFakt(id).Rows.Cast(Of DataRow)().Single()
                 Assert.Equal(4D, CDec(materijal("RMS_POS_UDIOZAVODA")))
+            End Sub)
+    End Sub
+
+    ' A production invoice (PRO Fakture, warehouse 3) to K1 with a note: A1 4 at 2.00 with the share 0.123456, A2 10 at 1.00.
+    Private Shared Function ProizvodnaFaktura(ByVal f As MainForm) As FaktureForm
+        Dim fak = Otvori(Of FaktureForm)(f, f.rpPRO, f.btnPROFakture)
+        Dim h = fak.Handle
+        Ucitaj(fak)
+        Assert.True(SacekajDok(Function() fak.GCZag.DataSource IsNot Nothing))
+        Klik(fak.btnNovoZaglavlje)
+        Unesi(fak.txtKupac, "K1") : Unesi(fak.txtKontoPar, "2110") : Unesi(fak.txtObrJed, "1")
+        fak.txtNapomena.Text = "Isporuka do petka"
+        Assert.Equal(0, ZatvoriPoruke(Sub() Klik(fak.btnSnimiZag)))
+        Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID)) > 0))
+        For Each s In {({"A1", 4D, 2D, 0.123456D}), ({"A2", 10D, 1D, 0D})}
+            Klik(fak.btnNovaStavka)
+            Unesi(fak.txtSifra, CStr(s(0)))
+            SacekajDok(Function() IsNumeric(fak.lblSkladRaspolozivo.Text))
+            fak.ceKolicina.EditValue = s(1) : Unesi(fak.ceKolicina, CStr(s(1)))
+            fak.ceVPC.EditValue = s(2) : Unesi(fak.ceVPC, CStr(s(2)))
+            fak.cePOSUdioZavoda.EditValue = s(3)
+            JobsDokumenti2Tests.Tekstovi(Sub() Klik(fak.btnSnimiSta))
+        Next
+        Assert.True(SacekajDok(Function() fak.GVSta.RowCount = 2 AndAlso Enumerable.Range(0, 2).All(Function(i) CInt(fak.GVSta.GetRowCellValue(i, fak.colRMS_ID)) > 0)))
+        Klik(fak.btnOtkaziSta)
+        Sacekaj(10)
+        Return fak
+    End Function
+
+    ''' <summary>The text of the preview the invoice's print window opens for the print kind (rgVrstaDokumenta).</summary>
+    Private Shared Function Ispis(ByVal fak As FaktureForm, ByVal vrsta As Short) As String
+        Assert.Equal(0, ZatvoriPoruke(Sub() Klik(fak.btnPrint)))
+        Dim p = Application.OpenForms.OfType(Of FakturePrintForm)().Single()
+        p.rgVrstaDokumenta.EditValue = vrsta
+        Dim tekst = JobsBezMenija2Tests.TekstPregleda(Sub() Assert.Equal(0, ZatvoriPoruke(Sub() Klik(p.btnPrint))))
+        p.Close()
+        Return tekst
+    End Function
+
+    ' The production invoice under LomPoslova: its line shows the share to 6 decimals (0.123456); the print kind 6 is the
+    ' production invoice with service (RMFakturaUCD: each line's "Kat:" text), the delivery note (kind 5) leaves out the
+    ' packaging (no " pk:" after the names). Under SofaMM the warranty print (kind 3) leaves out the invoice's note.
+    <Fact>
+    Public Sub ProductionInvoicePrintsUnderLomPoslovaAndSofaMM()
+        Pokreni()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim fak = ProizvodnaFaktura(f)
+            SaLicencom("LomPoslova",
+                Sub()
+                    fak.GVSta.FocusedRowHandle = fak.GVSta.LocateByValue(0, fak.colRMS_SIFRA, "A1")
+                    ZatvoriPoruke(Sub() Klik(fak.btnIzmjeniStavku))
+                    Assert.Equal(0.123456D, CDec(fak.cePOSUdioZavoda.EditValue))
+                    Klik(fak.btnOtkaziSta)
+                    Assert.Contains("Kat:", Ispis(fak, 6S))
+                    Dim otpremnica = Ispis(fak, 5S)
+                    Assert.Contains("Mlijeko", otpremnica)
+                    Assert.DoesNotContain(" pk:", otpremnica)
+                End Sub)
+            Assert.Contains("Isporuka do petka", Ispis(fak, 3S))
+            SaLicencom("SofaMM", Sub() Assert.DoesNotContain("Isporuka do petka", Ispis(fak, 3S)))
+            ZatvoriPoruke(Sub() fak.Close())
+        End Using
+    End Sub
+
+    ' Braravik: a customer order's warehouse order (VP Narudzbe kupaca, its print menu) lists the lines by their location
+    ' (the price list's description: A2 on shelf A before A1 on shelf B) and prints the location in place of the serial number.
+    <Fact>
+    Public Sub WarehouseOrderListsTheLinesByLocationUnderBraravik()
+        Dim podaci = JobsDokumenti2Tests.Podaci()
+        Dim ds As New DataSet("SkladCijene_Stream")
+        Dim t = ds.Tables.Add("tblSkladCijene")
+        For Each k In {"SKC_SKLADISTE", "SKC_SIFRA", "SKC_NC", "SKC_CIJENABEZ", "SKC_CIJENASA", "SKC_AKTIVNO", "SKC_WEB_IDE", "SKC_OPIS"}
+            t.Columns.Add(k)
+        Next
+        t.Rows.Add(1, "A1", "8", "10", "11.70", "true", "true", "Regal B") : t.Rows.Add(1, "A2", "4", "5", "5.85", "true", "true", "Regal A")
+        ds.WriteXml(Path.Combine(podaci, "SkladCijene_Stream.xml"), XmlWriteMode.IgnoreSchema)
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, podaci, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+        JobsDokumenti2Tests.Sifre()
+        JobsDokumenti2Tests.Narudzba()
+        SaLicencom("Braravik",
+            Sub()
+                Using f As New MainForm
+                    Dim h = f.Handle
+                    Dim nar = JobsDokumenti2Tests.Kupaca(f, f.rpVP, f.btnVPNarudzbeKupaca)
+                    Assert.True(SacekajDok(Function() nar.GVZag.RowCount = 1 AndAlso nar.GVSta.RowCount = 2))
+                    Dim tekst = JobsBezMenija2Tests.TekstPregleda(Sub() Assert.Equal(0, ZatvoriPoruke(Sub() JobsDokumenti2Tests.KlikStavke(nar.btnNalogSkladistu))))
+                    Assert.True(tekst.IndexOf("Regal A") > 0 AndAlso tekst.IndexOf("Regal A") < tekst.IndexOf("Regal B"), tekst)
+                    Assert.True(tekst.IndexOf("Hljeb") < tekst.IndexOf("Mlijeko"), tekst)
+                    ZatvoriPoruke(Sub() nar.Close())
+                End Using
             End Sub)
     End Sub
 End Class
