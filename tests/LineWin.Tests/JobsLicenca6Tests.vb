@@ -263,4 +263,46 @@ Public Class JobsLicenca6Tests
                 End Using
             End Sub)
     End Sub
+
+
+    ' The articles' options (SIF Artikli, its options list): under LomPoslova the list has the GS replacement groups' import
+    ' (9), which sets the import panel to it (its code "0", the DBF import's "1"); under SofaMM the TecDoc export (13) takes HARTNR from the
+    ' brand (ART_MARKA): A1 and A2 go out, A3 without its TecDoc number does not.
+    <Fact>
+    Public Sub ArticlesOptionsUnderLomPoslovaAndSofaMM()
+        Pokreni()
+        Dim f As New MainForm
+        Dim h = f.Handle
+        Dim opcija = Function(a As ArtikliForm, id As Integer) CType(a.cboOpcije.Properties.DataSource, DataTable).Select("ID = " & id).Select(Function(r) r("ID")).SingleOrDefault()
+        SaLicencom("LomPoslova",
+            Sub()
+                Dim a = Ucitaj(Otvori(Of ArtikliForm)(f, f.rpSIF, f.SIFArtikli))
+                a.cboOpcije.EditValue = opcija(a, 10)
+                Assert.Equal("1", a.lblCodeImport.Text)
+                a.cboOpcije.EditValue = opcija(a, 9)
+                Assert.Equal("0", a.lblCodeImport.Text)
+                Klik(a.btnOtkazImport)
+                a.Close()
+            End Sub)
+        SaLicencom("SofaMM",
+            Sub()
+                Dim a = Ucitaj(Otvori(Of ArtikliForm)(f, f.rpSIF, f.SIFArtikli))
+                Assert.Null(opcija(a, 9))
+                Dim izvoz As String() = Nothing
+                Using tm As New Timer With {.Interval = 100}
+                    AddHandler tm.Tick, Sub()
+                                            Dim d = Application.OpenForms.OfType(Of ExportToExcelForm)().FirstOrDefault(Function(x) x.Visible)
+                                            If d Is Nothing Then Exit Sub
+                                            tm.Stop()
+                                            izvoz = d.inDT.Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r("HARTNR"), r("SUPPLIERNR"), r("EARTNR"))).OrderBy(Function(x) x).ToArray()
+                                            d.Close()
+                                        End Sub
+                    tm.Start()
+                    a.cboOpcije.EditValue = opcija(a, 13)
+                End Using
+                Assert.Equal({"M-1|P1|T-1", "M-2|P1|T-2"}, izvoz)
+                a.Close()
+            End Sub)
+        f.Dispose()
+    End Sub
 End Class
