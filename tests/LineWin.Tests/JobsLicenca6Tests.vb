@@ -305,4 +305,38 @@ Public Class JobsLicenca6Tests
             End Sub)
         f.Dispose()
     End Sub
+
+    ' LomPoslova: a receipt calculation (VP Kalkulacije, warehouse 1) shows the supplementary unit's coefficient; its line
+    ' of A1 (10 at 1.20, sold at 1.71) keeps the coefficient 2.5 given.
+    <Fact>
+    Public Sub CalculationLineKeepsTheCoefficientUnderLomPoslova()
+        Pokreni()
+        Dim f = Glavna()
+        SaLicencom("LomPoslova",
+            Sub()
+                Dim k = Otvori(Of KalkulacijeForm)(f, f.rpVP, f.btnVPKalkulacije)
+                Assert.True(SacekajDok(Function() k.GCZag.DataSource IsNot Nothing))
+                Klik(k.btnNovoZaglavlje)
+                Unesi(k.txtDobavljac, "D1") : Unesi(k.txtKontoPar, "4320") : Unesi(k.txtKontoUlazniPDV, "2700") : Unesi(k.txtFakturaDobav, "F-17")
+                k.txtBroj.Text = "1"
+                k.deDatumFaktura.EditValue = Today
+                k.ceNetoFaktVrijednostEUR.EditValue = 12D
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(k.btnSnimiZag)))
+                Assert.True(SacekajDok(Function() k.GVZag.RowCount = 1 AndAlso CInt(k.GVZag.GetFocusedRowCellValue(k.colRMZ_ID)) > 0))
+                ZatvoriPoruke(Sub() Klik(k.btnNovaStavka))
+                Assert.True(k.ceKoeficijentKolicineA.Visible)
+                Unesi(k.txtSifraA, "A1")
+                k.ceKolicinaA.EditValue = 10D : Unesi(k.ceKolicinaA, "10")
+                k.ceFCA.EditValue = 1.2D : Unesi(k.ceFCA, "1.2")
+                k.ceVPCA.EditValue = 1.71D : Unesi(k.ceVPCA, "1.71")
+                k.ceKoeficijentKolicineA.EditValue = 2.5D
+                Assert.Empty(JobsDokumenti2Tests.Tekstovi(Sub() Klik(k.btnSnimiSta)))
+                Assert.True(SacekajDok(Function() k.GVSta.RowCount = 1 AndAlso CInt(k.GVSta.GetRowCellValue(0, k.colRMS_ID)) > 0))
+                Dim id = CInt(k.GVZag.GetFocusedRowCellValue(k.colRMZ_ID))
+                ZatvoriPoruke(Sub() Klik(k.btnOtkaziSta))
+                Sacekaj(10)
+                ZatvoriPoruke(Sub() k.Close())
+                Assert.Equal(2.5D, CDec(classRMSta.PopulateGridStaFakt(id).Rows.Cast(Of DataRow)().Single()("RMS_POS_UDIOZAVODA")))
+            End Sub)
+    End Sub
 End Class
