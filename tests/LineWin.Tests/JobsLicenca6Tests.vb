@@ -210,7 +210,8 @@ Public Class JobsLicenca6Tests
 
     ' The production invoice under LomPoslova: its line shows the share to 6 decimals (0.123456); the print kind 6 is the
     ' production invoice with service (RMFakturaUCD: each line's "Kat:" text), the delivery note (kind 5) leaves out the
-    ' packaging (no " pk:" after the names). Under SofaMM the warranty print (kind 3) leaves out the invoice's note.
+    ' packaging (no " pk:" after the names), as the barcode delivery note does (kind 13: no packaging 0.00 in A1's row).
+    ' Under SofaMM the warranty print (kind 3) leaves out the invoice's note.
     <Fact>
     Public Sub ProductionInvoicePrintsUnderLomPoslovaAndSofaMM()
         Pokreni()
@@ -227,6 +228,12 @@ Public Class JobsLicenca6Tests
                     Dim otpremnica = Ispis(fak, 5S)
                     Assert.Contains("Mlijeko", otpremnica)
                     Assert.DoesNotContain(" pk:", otpremnica)
+                    Assert.Equal(0, ZatvoriPoruke(Sub() Klik(fak.btnPrint)))
+                    Dim p = Application.OpenForms.OfType(Of FakturePrintForm)().Single()
+                    p.rgVrstaDokumenta.EditValue = 13S
+                    Dim red = JobsUpitiTests.Ispisano(p.btnPrint).Single(Function(r) r.Contains("A1"))
+                    p.Close()
+                    Assert.DoesNotContain(FormatNumber(0, 2), red)
                 End Sub)
             Assert.Contains("Isporuka do petka", Ispis(fak, 3S))
             SaLicencom("SofaMM", Sub() Assert.DoesNotContain("Isporuka do petka", Ispis(fak, 3S)))
