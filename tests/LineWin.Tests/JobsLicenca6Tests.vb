@@ -172,9 +172,10 @@ Public Class JobsLicenca6Tests
             End Sub)
     End Sub
 
-    ' A production invoice (PRO Fakture, warehouse 3) to K1 with a note: A1 4 at 2.00 with the share 0.123456, A2 10 at 1.00.
-    Private Shared Function ProizvodnaFaktura(ByVal f As MainForm) As FaktureForm
-        Dim fak = Otvori(Of FaktureForm)(f, f.rpPRO, f.btnPROFakture)
+    ' An invoice or pro-forma of the page's item (PRO Fakture: warehouse 3) to K1 with a note: A1 4 at 2.00 with the share
+    ' 0.123456, A2 10 at 1.00.
+    Private Shared Function Faktura(ByVal f As MainForm, ByVal strana As Object, ByVal komanda As Object) As FaktureForm
+        Dim fak = Otvori(Of FaktureForm)(f, strana, komanda)
         Dim h = fak.Handle
         Ucitaj(fak)
         Assert.True(SacekajDok(Function() fak.GCZag.DataSource IsNot Nothing))
@@ -217,7 +218,7 @@ Public Class JobsLicenca6Tests
         Pokreni()
         Using f As New MainForm
             Dim h = f.Handle
-            Dim fak = ProizvodnaFaktura(f)
+            Dim fak = Faktura(f, f.rpPRO, f.btnPROFakture)
             SaLicencom("LomPoslova",
                 Sub()
                     fak.GVSta.FocusedRowHandle = fak.GVSta.LocateByValue(0, fak.colRMS_SIFRA, "A1")
@@ -241,8 +242,9 @@ Public Class JobsLicenca6Tests
         End Using
     End Sub
 
-    ' Braravik: a customer order's warehouse order (VP Narudzbe kupaca, its print menu) lists the lines by their location
-    ' (the price list's description: A2 on shelf A before A1 on shelf B) and prints the location in place of the serial number.
+    ' Braravik: a customer order's warehouse order (VP Narudzbe kupaca, its print menu) and a pro-forma's (VP Predracuni, print
+    ' kind 3) list the lines by their location (the price list's description: A2 on shelf A before A1 on shelf B) and print
+    ' the location in place of the serial number.
     <Fact>
     Public Sub WarehouseOrderListsTheLinesByLocationUnderBraravik()
         Dim podaci = JobsDokumenti2Tests.Podaci()
@@ -267,6 +269,10 @@ Public Class JobsLicenca6Tests
                     Assert.True(tekst.IndexOf("Regal A") > 0 AndAlso tekst.IndexOf("Regal A") < tekst.IndexOf("Regal B"), tekst)
                     Assert.True(tekst.IndexOf("Hljeb") < tekst.IndexOf("Mlijeko"), tekst)
                     ZatvoriPoruke(Sub() nar.Close())
+                    Dim pre = Faktura(f, f.rpVP, f.btnVPPredracuni)
+                    tekst = Ispis(pre, 3S)
+                    Assert.True(tekst.IndexOf("Regal A") > 0 AndAlso tekst.IndexOf("Regal A") < tekst.IndexOf("Regal B"), tekst)
+                    ZatvoriPoruke(Sub() pre.Close())
                 End Using
             End Sub)
     End Sub
