@@ -1,7 +1,8 @@
 ' Stand-in cloud server: the prints of a goods document's lines whose sort the program sends encrypted (its
 ' key & EncryptString(sort, key), read with Store.Desifrirano): the labels of a document (CloudRM PrintReports, the
-' labels' reports and the other documents' prints that read it; CloudRMServisi PrintLabele, the Zebra labels) and the
-' levelling's print (CloudRM Report_Nivelacija). One row a kept line of the header sent (tblRMSta RMZ_ID), in table
+' labels' reports and the other documents' prints that read it; CloudRMServisi PrintLabele, the Zebra labels), the
+' levelling's print (CloudRM Report_Nivelacija) and a calculation's (PrintReportsKalkulacija: the KCV/KCM forms, its lines
+' numbered in RBR). One row a kept line of the header sent (tblRMSta RMZ_ID), in table
 ' RobnoTablica, with its header's RMZ_ columns and its article's ART_ columns, in the order the sort names: the
 ' SQL sort the screens make ("dbo.tblArtikli.ART_NAZIV DESC,dbo.tblRMSta.RMS_ID ASC"), each part by the column after
 ' its last dot; a column no row has is passed over, the lines' own order (RMS_ID) last. That reading of the sort (Redoslijed,
@@ -9,10 +10,10 @@
 ' supplier order's (PrintNarudzbaDOB, Store.vb).
 Partial Public Class Store
 
-    ''' <summary>The answer of PrintReports, PrintLabele or Report_Nivelacija; Nothing for any other operation.</summary>
+    ''' <summary>The answer of PrintReports, PrintReportsKalkulacija, PrintLabele or Report_Nivelacija; Nothing for any other operation.</summary>
     Private Function IspisListe(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
         Dim zagId As Object = Nothing
-        If (op.Contract = "ICloudRM" AndAlso op.Name = "PrintReports") OrElse (op.Contract = "ICloudRMServisi" AndAlso op.Name = "PrintLabele") Then
+        If (op.Contract = "ICloudRM" AndAlso {"PrintReports", "PrintReportsKalkulacija"}.Contains(op.Name)) OrElse (op.Contract = "ICloudRMServisi" AndAlso op.Name = "PrintLabele") Then
             zagId = ulaz("RMZ_ID")
         ElseIf op.Contract = "ICloudRM" AndAlso op.Name = "Report_Nivelacija" Then
             zagId = ulaz("ZagID")
@@ -50,6 +51,16 @@ Partial Public Class Store
         Dim odgovor As New DataSet("Izvjestaji1")
         t.DefaultView.Sort = Redoslijed(ulaz("xSort"), t, Function(k) k, "RMS_ID")
         odgovor.Tables.Add(t.DefaultView.ToTable("RobnoTablica"))
+        If op.Name = "PrintReportsKalkulacija" Then
+            ' A calculation's print (ObrazacKCV, ObrazacKCM, RMKalkulacijeLReport) numbers its lines (RBR) in the sort sent and
+            ' writes each line's margin percent into VDNaziv.
+            Dim k = odgovor.Tables(0)
+            If Not k.Columns.Contains("VDNaziv") Then k.Columns.Add("VDNaziv")
+            If Not k.Columns.Contains("RBR") Then k.Columns.Add("RBR", GetType(Integer))
+            For i = 0 To k.Rows.Count - 1
+                k.Rows(i)("RBR") = i + 1
+            Next
+        End If
         Dim rezultat As New Dictionary(Of String, Object) From {{"", Napravi(op.ReturnType, "Result", odgovor, VrstaOperacije.Citanje, Nothing)}}
         If op.Params.Any(Function(p) p.IsByRef) Then rezultat("sMessage") = ""
         Return rezultat
