@@ -10,7 +10,7 @@ Partial Public Class ObracunPlataForm
 
     ''' <summary>
     ''' 0 closes whichever service panel is open (payment date, allowances, posting, adding
-    ''' employees, bases, XML import) and shows the main split view again; Esc follows it.
+    ''' employees, bases, XML import) and shows the main split view again; Esc follows it. 1 to 6 show one of them.
     ''' </summary>
     Private Sub LockSERVISWindow(iNacin As Short)
         Select Case iNacin
@@ -24,7 +24,42 @@ Partial Public Class ObracunPlataForm
                 scGlavni.Dock = DockStyle.Fill
                 scGlavni.Visible = True
                 Me.CancelButton = btnIzlaz
+            Case Else
+                ' 1 to 6 (comboOpcije's options) show that panel in place of the split view: the allowances' panel with the
+                ' allowances to choose from, the employees' panel with the employees (partners of type 256) to check.
+                Dim panel As DevExpress.XtraEditors.GroupControl = {GroupControlDatumIsplate, GroupControlNaknade, GroupControlFinNalog, GCDodavanjeRadnika, GroupControlOsnovice, GroupControlImportXML}(iNacin - 1)
+                If panel Is GroupControlNaknade Then
+                    LookUpNaknade.Properties.DataSource = classPlateSTA.PopulateLookup.Tables(1)
+                    LookUpNaknade.Properties.ValueMember = "VM"
+                    LookUpNaknade.Properties.DisplayMember = "DM"
+                ElseIf panel Is GCDodavanjeRadnika Then
+                    gcDodajRadnike.DataSource = New DataView(classPartneri.cachePartneri, "P_TIP = '256'", "P_NAZIV", DataViewRowState.CurrentRows)
+                    If Not bPodesioSelektiranO Then selektiranO = New GridCheckMarkSelection(gvDodajRadnike, False)
+                    bPodesioSelektiranO = True
+                    selektiranO.ClearSelection()
+                End If
+                scGlavni.Visible = False
+                panel.Visible = True
+                panel.BringToFront()
         End Select
+    End Sub
+
+    ''' <summary>
+    ''' The screen's options (comboOpcije, empty in the designer): payment date, allowances, ledger order, adding employees,
+    ''' bases, XML import; choosing one shows its panel (LockSERVISWindow(index + 1)), and the choice is cleared again.
+    ''' </summary>
+    Private Sub PopulateComboOpcije()
+        For Each opcija In {"Datum isplate", "Naknade svim radnicima", "Finansijski nalog", "Dodavanje radnika", "Osnovice svim radnicima", "Import XML"}
+            comboOpcije.Properties.Items.Add(New DevExpress.XtraEditors.Controls.ImageComboBoxItem(opcija, comboOpcije.Properties.Items.Count, -1))
+        Next
+    End Sub
+
+    Private Sub comboOpcije_SelectedIndexChanged(sender As Object, e As EventArgs) Handles comboOpcije.SelectedIndexChanged
+        If isLoading OrElse comboOpcije.SelectedIndex < 0 Then Exit Sub
+        LockSERVISWindow(CShort(comboOpcije.SelectedIndex + 1))
+        isLoading = True
+        comboOpcije.SelectedIndex = -1
+        isLoading = False
     End Sub
 
     ''' <summary>The payroll list, the lookups of the header panel (months, kinds of payment, bases) and the main view.</summary>
@@ -38,6 +73,7 @@ Partial Public Class ObracunPlataForm
             cboVrstaIsplate.Properties.Items.Add(VrstaIsplate)
         Next VrstaIsplate
         PopulateLookUpOsnovica()
+        PopulateComboOpcije()
         gcObracuni.DataSource = classPlateZAG.PopulateGridZag(myPRIKAZ)
         LockSERVISWindow(0)
         LockBasicWindow(0)

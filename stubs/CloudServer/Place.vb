@@ -12,8 +12,9 @@
 ' the statistics' saved pivot definitions (CloudCommon Statistika_*) are kept by name and module; the attendance's entries
 ' (Evidencija_*) are kept as sent and listed by period, department and worker; the daily fill-in tops each worker's day
 ' up to the hours sent, and the new time sheet (TimeSheet_Novi) gives them by worker and day in the time sheet's columns.
-' The chosen workers sent encrypted are added to a payroll (DodajRadnikeObracunu), and the contracts for work chosen give
-' their RS specification (UgovoriOD_SpecifikacijaRS_DL2/DL3_Izvjestaj), both read with Store.Desifrirano.
+' The chosen workers sent encrypted are added to a payroll (DodajRadnikeObracunu), the contracts for work chosen give
+' their RS specification (UgovoriOD_SpecifikacijaRS_DL2/DL3_Izvjestaj), and an allowance given to all workers keeps its name
+' sent encrypted (DodajNaknaduSvimRadnicima's xNaknada), all read with Store.Desifrirano.
 Partial Public Class Store
 
     Private Shared ReadOnly PlaceOperacije As String() = {"SnimiObracun", "PopulateGridSta", "LoadSta", "SnimiStavku", "BrisiStavku", "BrisiMultiStavke", "BrisiObracun",
@@ -269,7 +270,7 @@ Partial Public Class Store
                             Dim vrsta = CShort(ulaz("Vrsta"))
                             If vrsta > 1S Then Continue For
                             Dim t = ds.Tables("Dodaci")
-                            t.Rows.Add(noviId(t), st("PLS_ID"), CInt(ulaz("iNaknada")), If(vrsta = 0S, CDec(ulaz("decIznos")), Math.Round(CDec(ulaz("decIznos")) * SSIznos(st, "PLS_SATI") / 8D, 2)), ulaz("xNaknada"))
+                            t.Rows.Add(noviId(t), st("PLS_ID"), CInt(ulaz("iNaknada")), If(vrsta = 0S, CDec(ulaz("decIznos")), Math.Round(CDec(ulaz("decIznos")) * SSIznos(st, "PLS_SATI") / 8D, 2)), Desifrirano(ulaz("xNaknada")))
                         End If
                     Next
                     preracunajSve(zagId)
