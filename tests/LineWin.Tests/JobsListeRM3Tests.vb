@@ -121,4 +121,76 @@ Public Class JobsListeRM3Tests
         End Using
     End Sub
 
+    ''' <summary>Runs the job with the licence option granted (as JobsLicencaTests.SaLicencom), then takes it back.</summary>
+    Private Shared Sub SaLicencom(ByVal opcija As String, ByVal posao As Action)
+        Dim opcije = CType(GetType(MainForm).Assembly.GetType("LineWin.modMain").GetField("mLicenceOpcije", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), HashSet(Of String))
+        Dim imala = opcije.Contains(opcija)
+        opcije.Add(opcija)
+        Try
+            posao()
+        Finally
+            If Not imala Then opcije.Remove(opcija)
+        End Try
+    End Sub
+
+    ' A transfer's calculation (VP Prijenosnice -> btnPrintKalkulacijaPrijenosnica, RMPrijenosnicaKalkReport: its sort sent
+    ' encrypted to PRI_PrintIzvjestaje) from warehouse 1 to 4: with no lines nothing prints; A1 Mlijeko 3 and A2 Hljeb 4 sorted
+    ' by name print Hljeb first; under Braravik each line's catalogue column is its description in the issuing warehouse's
+    ' prices (SKC_OPIS: A1 "Opis 1", A2 "Opis 2") and the lines go by it, Mlijeko first.
+    <Fact>
+    Public Sub TransfersCalculationFollowsTheSortSentAndUnderBraravikTheDescriptions()
+        server.Stop()
+        Dim folder = JobsUpitiTests.Podaci()
+        Dim ds As New DataSet("SkladCijene_Stream")
+        Dim t = ds.Tables.Add("tblSkladCijene")
+        For Each k In {"SKC_SKLADISTE", "SKC_SIFRA", "SKC_NC", "SKC_CIJENABEZ", "SKC_CIJENASA", "SKC_AKTIVNO", "SKC_WEB_IDE", "SKC_MINMARZA", "SKC_OPIS"}
+            t.Columns.Add(k)
+        Next
+        For Each s In {1, 4}
+            t.Rows.Add(s, "A1", "1.00", "1.71", "2.00", "true", "true", "0", "Opis 1") : t.Rows.Add(s, "A2", "0.50", "0.85", "1.00", "true", "true", "0", "Opis 2")
+        Next
+        ds.WriteXml(Path.Combine(folder, "SkladCijene_Stream.xml"), XmlWriteMode.IgnoreSchema)
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, folder, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+        GL_ROBNO = 1
+        Try
+            JobsUpitiTests.Ucitaj()
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim p = Otvori(Of PrijenosniceForm)(f, f.rpVP, f.btnVPPrijenosnice)
+                JobsInventureTests.Ucitana(p)
+                Assert.True(SacekajDok(Function() p.GCZag.DataSource IsNot Nothing))
+                Klik(p.btnNovoZaglavlje)
+                p.txtBroj.Text = "1"
+                p.deDatum.EditValue = Today
+                p.cboKonto2.EditValue = 4S
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(p.btnSnimiZag)))
+                Assert.True(SacekajDok(Function() p.GVZag.RowCount = 1 AndAlso CInt(p.GVZag.GetFocusedRowCellValue(p.colRMZ_ID)) > 0))
+                Dim prije = Application.OpenForms.Count
+                ZatvoriPoruke(Sub() JobsStalnaTests.KlikStavke(p.btnPrintKalkulacijaPrijenosnica))
+                Assert.Equal(prije, Application.OpenForms.Count)
+                ZatvoriPoruke(Sub() Klik(p.btnNovaStavka))
+                For Each s In {({"A1", 3D}), ({"A2", 4D})}
+                    JobsPodformeTests.RM("Unesi", p.txtSifra, CStr(s(0)))
+                    p.ceKolicina.EditValue = s(1)
+                    JobsPodformeTests.RM("Unesi", p.ceKolicina, CStr(s(1)))
+                    ' The issuing warehouse has no stock of it: the screen asks whether to move more than the stock (yes).
+                    JobsStalnaTests.Odgovori(DialogResult.Yes, Sub() Klik(p.btnSnimiSta))
+                Next
+                Assert.True(SacekajDok(Function() p.GVSta.RowCount = 2 AndAlso Enumerable.Range(0, 2).All(Function(i) CInt(p.GVSta.GetRowCellValue(i, p.colRMS_ID)) > 0)))
+                ZatvoriPoruke(Sub() Klik(p.btnOtkaziSta))
+                p.GVSta.Columns.Cast(Of DevExpress.XtraGrid.Columns.GridColumn)().First(Function(c) c.FieldName = "ART_NAZIV").SortOrder = DevExpress.Data.ColumnSortOrder.Ascending
+                Dim tekst = JobsBezMenija2Tests.TekstPregleda(Sub() JobsStalnaTests.KlikStavke(p.btnPrintKalkulacijaPrijenosnica))
+                Assert.True(tekst.IndexOf("Hljeb") >= 0 AndAlso tekst.IndexOf("Hljeb") < tekst.IndexOf("Mlijeko"), tekst)
+                SaLicencom("Braravik", Sub()
+                                           tekst = JobsBezMenija2Tests.TekstPregleda(Sub() JobsStalnaTests.KlikStavke(p.btnPrintKalkulacijaPrijenosnica))
+                                       End Sub)
+                Assert.True(tekst.IndexOf("Opis 1") >= 0 AndAlso tekst.IndexOf("Mlijeko") >= 0 AndAlso tekst.IndexOf("Mlijeko") < tekst.IndexOf("Hljeb") AndAlso tekst.IndexOf("Opis 2") >= 0, tekst)
+                ZatvoriPoruke(Sub() p.Close())
+            End Using
+        Finally
+            GL_ROBNO = 0
+        End Try
+    End Sub
+
 End Class
