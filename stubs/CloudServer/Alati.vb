@@ -112,7 +112,7 @@ Partial Public Class Store
             Select Case op.Name
                 Case "PopulateGridSchZagByte"
                     Dim t = zag.Clone()
-                    For Each k In {"P_NAZIV", "ISPORUKA_NACIN", "ISPORUKA_STATUS"}
+                    For Each k In {"P_NAZIV", "PARTNERNAZIV", "ISPORUKA_NACIN", "ISPORUKA_STATUS"}.Where(Function(x) Not t.Columns.Contains(x))
                         t.Columns.Add(k)
                     Next
                     Dim sifra = Convert.ToString(vrijednost("Sifra"))
@@ -121,6 +121,7 @@ Partial Public Class Store
                         If sifra <> "" AndAlso sta.Select("RMZ_ID = " & CInt(r(0)) & " AND RMS_SIFRA = '" & sifra.Replace("'", "''") & "'").Length = 0 Then Continue For
                         t.ImportRow(r)
                         t.Rows(t.Rows.Count - 1)("P_NAZIV") = NazivPartnera(firma, r("RMZ_PARTNER"))
+                        t.Rows(t.Rows.Count - 1)("PARTNERNAZIV") = t.Rows(t.Rows.Count - 1)("P_NAZIV") ' the name under the field FaktureSchedule's grid names
                     Next
                     pogled.Tables.Add(t)
                 Case "PopulateGridSchSta", "FaktureSch_LoadSta"
