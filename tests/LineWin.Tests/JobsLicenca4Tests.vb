@@ -131,4 +131,110 @@ Public Class JobsLicenca4Tests
             End Sub)
     End Sub
 
+    ''' <summary>JobsUpitiTests' documents (D1's calculation, K1's invoice in warehouse 1), K1 with its e-mail.</summary>
+    Private Sub Dokumenti()
+        Pisi("Partneri", Tabela("tblPartneri", {"P_SIFRA", "P_NAZIV", "P_TIP", "P_Aktivno", "P_PLUKASE", "P_EMAIL"},
+                                New Object() {"D1", "Dobavljac d.o.o.", "2", 1, 11, ""}, New Object() {"K1", "Kupac d.o.o.", "254", 1, 12, "k1@kupac.example"}))
+        Pokreni()
+        JobsUpitiTests.Ucitaj()
+        JobsUpitiTests.Dokumenti()
+    End Sub
+
+    ' ElektronskeFakture: an invoice (VP Fakture) is mailed as an electronic invoice (its context menu's item, there only under
+    ' the option) to the first address typed, a copy to the others that are addresses ("nije-adresa" is left out), as a repeated
+    ' send. Its print offers the electronic seal: while none is kept (Secure/potpis_pecat.png) the invoice prints its usual
+    ' footer; with the seal kept, the stamped footer names the buyer's e-mail.
+    <Fact>
+    Public Sub InvoiceIsMailedElectronicallyAndPrintsWithTheSealUnderElektronskeFakture()
+        Dim staro = {GL_ROBNO, GL_PRO}
+        GL_ROBNO = 1 : GL_PRO = 1
+        Try
+            Dokumenti()
+            SaLicencom("ElektronskeFakture",
+                Sub()
+                    Using f As New MainForm
+                        Dim h = f.Handle
+                        Dim fak = JobsKnjizenjeTests.Pokreni(Of FaktureForm)(f, f.rpVP, f.btnVPFakture)
+                        Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso fak.GVSta.RowCount = 2))
+                        Assert.True(fak.cm_eMail_CC_EL.Available)
+                        Using t As New Timer With {.Interval = 100}
+                            AddHandler t.Tick, Sub()
+                                                   Dim d = Application.OpenForms.OfType(Of SlanjeEmailaCCForm)().FirstOrDefault(Function(x) x.Visible)
+                                                   If d Is Nothing Then Exit Sub
+                                                   t.Stop()
+                                                   d.txtPosaljiSlobodno.Text = "k1@kupac.example;nije-adresa;racun@kupac.example"
+                                                   d.cePonovi.Checked = True
+                                                   Klik(d.btnNastavi)
+                                                   If d.Visible Then d.Close()
+                                               End Sub
+                            t.Start()
+                            fak.cm_eMail_CC_EL.PerformClick()
+                        End Using
+                        Dim broj = CStr(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_DOK))
+                        Assert.Equal({"k1@kupac.example|racun@kupac.example|Ponovljena " & LR(3309) & " " & broj & " K1"}, Poslano().ToArray())
+                        Assert.Equal(0, ZatvoriPoruke(Sub() Klik(fak.btnPrint)))
+                        Dim p = Application.OpenForms.OfType(Of FakturePrintForm)().Single()
+                        Assert.True(p.chkElektronskiPecat.Visible)
+                        p.chkElektronskiPecat.Checked = True
+                        Assert.DoesNotContain("k1@kupac.example", JobsBezMenija2Tests.TekstPregleda(Sub() Klik(p.btnPrint)))
+                        Dim cl As New CloudDocumentManager.CloudDocumentManagerClient
+                        cl.Endpoint.Address = New ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudDocumentManager"))
+                        Using slika As New Drawing.Bitmap(4, 4), m As New MemoryStream()
+                            slika.Save(m, Drawing.Imaging.ImageFormat.Png)
+                            cl.UploadDocument(gFirmaGUID, "Secure", "potpis_pecat.png", "", m.ToArray())
+                        End Using
+                        cl.Close()
+                        Assert.Contains("k1@kupac.example", JobsBezMenija2Tests.TekstPregleda(Sub() Klik(p.btnPrint)))
+                        p.Close()
+                        ZatvoriPoruke(Sub() fak.Close())
+                    End Using
+                End Sub)
+        Finally
+            GL_ROBNO = staro(0) : GL_PRO = staro(1)
+        End Try
+    End Sub
+
+    ' ElektronskeFakture: the collective invoice (VP Zbirne fakture) sends by e-mail: without a buyer it warns; for K1 this month
+    ' it previews the collective invoice and keeps it as a PDF (My Documents) with the invoice's lines, A1 and A2.
+    <Fact>
+    Public Sub CollectiveInvoiceIsKeptAsPdfForMailingUnderElektronskeFakture()
+        Dim staro = {GL_ROBNO, GL_PRO}
+        GL_ROBNO = 1 : GL_PRO = 1
+        Try
+            Dokumenti()
+            Dim pdf = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Document.pdf")
+            If File.Exists(pdf) Then File.Delete(pdf)
+            SaLicencom("ElektronskeFakture",
+                Sub()
+                    Using f As New MainForm
+                        Dim h = f.Handle
+                        Dim z = Otvori(Of RMZbirneFaktureUpitnaForm)(f, f.rpVP, f.btnVPZbirneFakture)
+                        ' Its Load builds its proposed period as day-first text, as the users' culture reads it.
+                        Dim kultura = Threading.Thread.CurrentThread.CurrentCulture
+                        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("hr-HR")
+                        Try
+                            JobsInventureTests.Ucitana(z)
+                        Finally
+                            Threading.Thread.CurrentThread.CurrentCulture = kultura
+                        End Try
+                        z.txtDokument.Text = "Z-1"
+                        z.txtObrJed.Text = "1"
+                        Assert.Equal(1, ZatvoriPoruke(Sub() Klik(z.btnSlanjeEmailom)))
+                        z.txtKupac.Text = "K1"
+                        z.deOdDatuma.EditValue = New Date(Today.Year, Today.Month, 1)
+                        z.deDodatuma.EditValue = Today
+                        z.RBGVrsta.SelectedIndex = 1
+                        Assert.Contains("Mlijeko", JobsBezMenija2Tests.TekstPregleda(Sub() Klik(z.btnSlanjeEmailom)))
+                        Using d = UglyToad.PdfPig.PdfDocument.Open(pdf)
+                            Dim tekst = String.Join(" ", d.GetPages().Select(Function(x) x.Text))
+                            Assert.Contains("Mlijeko", tekst) : Assert.Contains("Hljeb", tekst)
+                        End Using
+                        ZatvoriPoruke(Sub() z.Close())
+                    End Using
+                End Sub)
+        Finally
+            GL_ROBNO = staro(0) : GL_PRO = staro(1)
+        End Try
+    End Sub
+
 End Class
