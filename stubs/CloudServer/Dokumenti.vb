@@ -67,7 +67,7 @@ Partial Public Class Store
         End If
         ' A goods invoice's print data (PrintFaktura, the delivery note's and warehouse order's): as a service invoice's (IspisFakture),
         ' with what the delivery note reads besides: the line's purchase price and location, the header's way of delivery
-        ' and whether it is free, the article's country of origin.
+        ' and whether it is free, the article's country of origin and (for a line without one) its catalogue number.
         If op.Name = "PrintFaktura" AndAlso op.Contract = "ICloudRM" Then
             Dim ispis = IspisFakture(firma, CInt(ulaz("FazID")))
             Dim t = ispis.Tables("Faktura")
@@ -86,6 +86,8 @@ Partial Public Class Store
                     t.Rows(i)("NC") = broj(stavke(i), "RMS_NC") : t.Rows(i)("LOKACIJA") = ""
                     t.Rows(i)("RMZ_ISPORUKA_NACIN") = broj(z, "RMZ_ISPORUKA_NACIN") : t.Rows(i)("RMZ_ISPORUKA_BESPLATNA") = broj(z, "RMZ_ISPORUKA_BESPLATNA")
                     t.Rows(i)("ART_ZEMLJAPORIJEKLA") = If(a IsNot Nothing AndAlso a.Table.Columns.Contains("ART_ZEMLJAPORIJEKLA"), a("ART_ZEMLJAPORIJEKLA"), DBNull.Value)
+                    ' The article's catalogue number as the article keeps it (the line keeps none).
+                    If Convert.ToString(t.Rows(i)("ARTIKAL_KAT")) = "" AndAlso a IsNot Nothing AndAlso a.Table.Columns.Contains("ART_KATBR") Then t.Rows(i)("ARTIKAL_KAT") = Convert.ToString(a("ART_KATBR"))
                 Next
             End SyncLock
             ' In the sort sent encrypted (IspisListe.vb).

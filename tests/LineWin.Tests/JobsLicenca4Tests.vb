@@ -11,13 +11,18 @@ Public Class JobsLicenca4Tests
     Implements IDisposable
 
     Private server As CloudServer.Server
-    ' JobsUpitiTests' warehouses, partners and articles, the company's mail sender (its SMTPFrom setting).
+    ' JobsUpitiTests' warehouses and accounts; the partners (K1 with its e-mail and contact, K2 without), the articles with
+    ' their catalogue numbers and the company's mail sender (its SMTPFrom setting).
     Private ReadOnly folder As String
 
     Public Sub New()
         Prijavi()
         folder = JobsUpitiTests.Podaci()
         Pisi("FirmaSettings", Tabela("FirmaSettings", {"Naziv", "Value1", "Value2"}, New Object() {"SMTPFrom", "racuni@firma.example", ""}))
+        Pisi("Partneri", Tabela("tblPartneri", {"P_SIFRA", "P_NAZIV", "P_TIP", "P_Aktivno", "P_PLUKASE", "P_EMAIL", "P_KONTAKTOSOBA"}, New Object() {"D1", "Dobavljac d.o.o.", "2", 1, 11, "", ""},
+                                New Object() {"K1", "Kupac d.o.o.", "254", 1, 12, "k1@kupac.example", "nabava@kupac.example"}, New Object() {"K2", "Drugi d.o.o.", "254", 1, 13, "", ""}))
+        Pisi("Artikli", Tabela("tblArtikli", {"ART_SIFRA", "ART_NAZIV", "ART_JM", "ART_GRUPA", "ART_TARIFA", "ART_VRSTA", "ART_AKTIVNO", "ART_POS_PLUKASE", "ART_KATBR"},
+                               New Object() {"A1", "Mlijeko", "l", "1", "E", "346", "true", "1", "K-1"}, New Object() {"A2", "Hljeb", "kom", "1", "E", "346", "true", "2", "K-2"}))
         Pokreni()
         If Directory.Exists(CloudServer.Store.PostaFolder) Then Directory.Delete(CloudServer.Store.PostaFolder, True)
     End Sub
@@ -90,65 +95,57 @@ Public Class JobsLicenca4Tests
         Return Text.Encoding.UTF8.GetString(b.ToArray())
     End Function
 
-    ' ElektronskeFakture: the automatic invoices' templates (ALAutoTemplate -> FaktureSchedule) mail their partner's card with
-    ' Ctrl+M (overdue debt), O (card), B (database status), N (year's end), U (licence expiry) and R (overpayment): to K1's
-    ' e-mail, a copy to its contact person or to the fixed address. K2's template has no e-mail: a warning, nothing sent.
-    <Fact>
-    Public Sub TemplatesNoticesAreMailedToThePartnerUnderElektronskeFakture()
-        Pisi("Partneri", Tabela("tblPartneri", {"P_SIFRA", "P_NAZIV", "P_TIP", "P_Aktivno", "P_PLUKASE", "P_EMAIL", "P_KONTAKTOSOBA"},
-                                New Object() {"K1", "Kupac d.o.o.", "254", 1, 12, "k1@kupac.example", "nabava@kupac.example"}, New Object() {"K2", "Drugi d.o.o.", "254", 1, 13, "", ""}))
-        Pokreni()
-        ' The two templates of warehouse 1, as the template screen saves them.
-        Dim c As New CloudRMSCH.CloudRMSCHClient
-        c.Endpoint.Address = New ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRMSCH"))
-        For Each p In {"K1", "K2"}
-            c.SaveZag(New CloudRMSCH.SCHSnimiZagRequest(gFirmaGUID, True, New CloudRMSCH.classSCHZag With {.P02_RMZ_SKLADISTE = 1, .P09_RMZ_VD = 21, .P13_RMZ_PARTNER = p}, Nothing))
-        Next
-        c.Close()
-        JobsUpitiTests.Ucitaj()
-        Assert.True(SacekajDok(Function()
-                                   classPartneri.QueuePartneri(1)
-                                   Return classPartneri.cachePartneri.Columns.Contains("P_EMAIL") AndAlso classPartneri.cachePartneri.Rows.Find("K1") IsNot Nothing
-                               End Function))
-        SaLicencom("ElektronskeFakture",
-            Sub()
-                Using f As New MainForm
-                    Dim h = f.Handle
-                    Dim s = Ucitaj(Otvori(Of FaktureSchedule)(f, f.rpALATI, f.ALAutoTemplate))
-                    Assert.True(SacekajDok(Function() s.GVZag.RowCount = 2))
-                    Dim tipka = Sub(k As Keys) GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(s, New Object() {New KeyEventArgs(Keys.Control Or k)})
-                    s.GVZag.FocusedRowHandle = s.GVZag.LocateByValue(0, s.colRMZ_PARTNER, "K2")
-                    Assert.Equal(1, ZatvoriPoruke(Sub() tipka(Keys.M)))
-                    s.GVZag.FocusedRowHandle = s.GVZag.LocateByValue(0, s.colRMZ_PARTNER, "K1")
-                    For Each k In {Keys.M, Keys.O, Keys.B, Keys.N, Keys.U, Keys.R}
-                        Assert.Equal(0, ZatvoriPoruke(Sub() tipka(k)))
-                    Next
-                    Dim kome = "k1@kupac.example|nabava@kupac.example|", fiksno = "k1@kupac.example|Izlazne.Fakture@dobavljac.example|"
-                    Assert.Equal({kome & "Obavijest o dospjelom dugu Kupac d.o.o.", fiksno & "Kartica Kupac d.o.o.", fiksno & "Obavijest o statusu vaše baze podataka -  Kupac d.o.o.",
-                                  kome & "Kartica KRAJ GODINE:  Kupac d.o.o.", kome & "Obavijest o uskorom isticanju Licence. Kupac d.o.o.", kome & "Obavijest o PRETPLATI Kupac d.o.o."}, Poslano().ToArray())
-                    ZatvoriPoruke(Sub() s.Close())
-                End Using
-            End Sub)
-    End Sub
-
-    ''' <summary>JobsUpitiTests' documents (D1's calculation, K1's invoice in warehouse 1), K1 with its e-mail.</summary>
+    ''' <summary>JobsUpitiTests' documents: D1's calculation, K1's invoice in warehouse 1.</summary>
     Private Sub Dokumenti()
-        Pisi("Partneri", Tabela("tblPartneri", {"P_SIFRA", "P_NAZIV", "P_TIP", "P_Aktivno", "P_PLUKASE", "P_EMAIL"},
-                                New Object() {"D1", "Dobavljac d.o.o.", "2", 1, 11, ""}, New Object() {"K1", "Kupac d.o.o.", "254", 1, 12, "k1@kupac.example"}))
-        Pokreni()
         JobsUpitiTests.Ucitaj()
         JobsUpitiTests.Dokumenti()
     End Sub
 
-    ' ElektronskeFakture: an invoice (VP Fakture) is mailed as an electronic invoice (its context menu's item, there only under
+    ' ElektronskeFakture: the automatic invoices' templates (ALAutoTemplate -> FaktureSchedule) mail their partner's card with
+    ' Ctrl+M (overdue debt), O (card), B (database status), N (year's end), U (licence expiry) and R (overpayment): to K1's
+    ' e-mail, a copy to its contact person or to the fixed address; K2's template has no e-mail: a warning, nothing sent.
+    ' An invoice (VP Fakture) is mailed as an electronic invoice (its context menu's item, there only under
     ' the option) to the first address typed, a copy to the others that are addresses ("nije-adresa" is left out), as a repeated
     ' send. Its print offers the electronic seal: while none is kept (Secure/potpis_pecat.png) the invoice prints its usual
-    ' footer; with the seal kept, the stamped footer names the buyer's e-mail.
+    ' footer; with the seal kept, the stamped footer names the buyer's e-mail. The collective invoice (VP Zbirne fakture) sends
+    ' by e-mail: without a buyer it warns; for K1 this month it previews the collective invoice and keeps it as a PDF (My
+    ' Documents) with the invoice's lines.
     <Fact>
-    Public Sub InvoiceIsMailedElectronicallyAndPrintsWithTheSealUnderElektronskeFakture()
+    Public Sub InvoicesAreMailedElectronicallyAndPrintWithTheSealUnderElektronskeFakture()
         Dim staro = {GL_ROBNO, GL_PRO}
         GL_ROBNO = 1 : GL_PRO = 1
         Try
+            ' The two templates of warehouse 1, as the template screen saves them.
+            Dim c As New CloudRMSCH.CloudRMSCHClient
+            c.Endpoint.Address = New ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRMSCH"))
+            For Each p In {"K1", "K2"}
+                c.SaveZag(New CloudRMSCH.SCHSnimiZagRequest(gFirmaGUID, True, New CloudRMSCH.classSCHZag With {.P02_RMZ_SKLADISTE = 1, .P09_RMZ_VD = 21, .P13_RMZ_PARTNER = p}, Nothing))
+            Next
+            c.Close()
+            JobsUpitiTests.Ucitaj()
+            Assert.True(SacekajDok(Function()
+                                       classPartneri.QueuePartneri(1)
+                                       Return classPartneri.cachePartneri.Columns.Contains("P_EMAIL") AndAlso classPartneri.cachePartneri.Rows.Find("K1") IsNot Nothing
+                                   End Function))
+            SaLicencom("ElektronskeFakture",
+                Sub()
+                    Using f As New MainForm
+                        Dim h = f.Handle
+                        Dim s = Ucitaj(Otvori(Of FaktureSchedule)(f, f.rpALATI, f.ALAutoTemplate))
+                        Assert.True(SacekajDok(Function() s.GVZag.RowCount = 2))
+                        Dim tipka = Sub(k As Keys) GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(s, New Object() {New KeyEventArgs(Keys.Control Or k)})
+                        s.GVZag.FocusedRowHandle = s.GVZag.LocateByValue(0, s.colRMZ_PARTNER, "K2")
+                        Assert.Equal(1, ZatvoriPoruke(Sub() tipka(Keys.M)))
+                        s.GVZag.FocusedRowHandle = s.GVZag.LocateByValue(0, s.colRMZ_PARTNER, "K1")
+                        For Each k In {Keys.M, Keys.O, Keys.B, Keys.N, Keys.U, Keys.R}
+                            Assert.Equal(0, ZatvoriPoruke(Sub() tipka(k)))
+                        Next
+                        Dim kome = "k1@kupac.example|nabava@kupac.example|", fiksno = "k1@kupac.example|Izlazne.Fakture@dobavljac.example|"
+                        Assert.Equal({kome & "Obavijest o dospjelom dugu Kupac d.o.o.", fiksno & "Kartica Kupac d.o.o.", fiksno & "Obavijest o statusu vaše baze podataka -  Kupac d.o.o.",
+                                      kome & "Kartica KRAJ GODINE:  Kupac d.o.o.", kome & "Obavijest o uskorom isticanju Licence. Kupac d.o.o.", kome & "Obavijest o PRETPLATI Kupac d.o.o."}, Poslano().ToArray())
+                        ZatvoriPoruke(Sub() s.Close())
+                    End Using
+                End Sub)
             Dokumenti()
             SaLicencom("ElektronskeFakture",
                 Sub()
@@ -171,7 +168,7 @@ Public Class JobsLicenca4Tests
                             fak.cm_eMail_CC_EL.PerformClick()
                         End Using
                         Dim broj = CStr(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_DOK))
-                        Assert.Equal({"k1@kupac.example|racun@kupac.example|Ponovljena " & LR(3309) & " " & broj & " K1"}, Poslano().ToArray())
+                        Assert.Equal("k1@kupac.example|racun@kupac.example|Ponovljena " & LR(3309) & " " & broj & " K1", Poslano().Last())
                         Assert.Equal(0, ZatvoriPoruke(Sub() Klik(fak.btnPrint)))
                         Dim p = Application.OpenForms.OfType(Of FakturePrintForm)().Single()
                         Assert.True(p.chkElektronskiPecat.Visible)
@@ -187,27 +184,8 @@ Public Class JobsLicenca4Tests
                         Assert.Contains("k1@kupac.example", JobsBezMenija2Tests.TekstPregleda(Sub() Klik(p.btnPrint)))
                         p.Close()
                         ZatvoriPoruke(Sub() fak.Close())
-                    End Using
-                End Sub)
-        Finally
-            GL_ROBNO = staro(0) : GL_PRO = staro(1)
-        End Try
-    End Sub
-
-    ' ElektronskeFakture: the collective invoice (VP Zbirne fakture) sends by e-mail: without a buyer it warns; for K1 this month
-    ' it previews the collective invoice and keeps it as a PDF (My Documents) with the invoice's lines, A1 and A2.
-    <Fact>
-    Public Sub CollectiveInvoiceIsKeptAsPdfForMailingUnderElektronskeFakture()
-        Dim staro = {GL_ROBNO, GL_PRO}
-        GL_ROBNO = 1 : GL_PRO = 1
-        Try
-            Dokumenti()
-            Dim pdf = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Document.pdf")
-            If File.Exists(pdf) Then File.Delete(pdf)
-            SaLicencom("ElektronskeFakture",
-                Sub()
-                    Using f As New MainForm
-                        Dim h = f.Handle
+                        Dim pdf = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Document.pdf")
+                        If File.Exists(pdf) Then File.Delete(pdf)
                         Dim z = Otvori(Of RMZbirneFaktureUpitnaForm)(f, f.rpVP, f.btnVPZbirneFakture)
                         ' Its Load builds its proposed period as day-first text, as the users' culture reads it.
                         Dim kultura = Threading.Thread.CurrentThread.CurrentCulture
@@ -233,6 +211,75 @@ Public Class JobsLicenca4Tests
                     End Using
                 End Sub)
         Finally
+            GL_ROBNO = staro(0) : GL_PRO = staro(1)
+        End Try
+    End Sub
+
+    ''' <summary>The texts of the preview the command opens (each printed cell's), the preview closed.</summary>
+    Private Shared Function Celije(ByVal komanda As Action) As List(Of String)
+        Dim prije = Application.OpenForms.Cast(Of Form)().ToList()
+        Assert.Equal(0, ZatvoriPoruke(komanda))
+        Dim p = Application.OpenForms.Cast(Of Form)().Single(Function(x) Not prije.Contains(x))
+        Dim svi = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance
+        Dim pogled = p.Controls.Cast(Of Control)().Single(Function(c) c.GetType().Name = "PagesView")
+        Dim ps = pogled.GetType().GetField("_ps", svi).GetValue(pogled)
+        Dim tekstovi As New List(Of String)
+        For Each strana In CType(ps.GetType().GetProperty("Document", svi).GetValue(ps), IEnumerable)
+            For Each i In CType(strana.GetType().GetField("Items", svi).GetValue(strana), IEnumerable)
+                Dim t = i.GetType().GetField("Text", svi).GetValue(i)
+                If t IsNot Nothing Then tekstovi.Add(CStr(t).Trim())
+            Next
+        Next
+        p.Close()
+        Return tekstovi
+    End Function
+
+    ' CyteRen, PeltaVik and JaldaVan on the invoice (VP Fakture): under CyteRen a header saved without a mark is marked FR and
+    ' its print shows each line's catalogue number over its code (A1 under K-1) in the column "catalogue no. code"; under
+    ' PeltaVik the invoice marked OL prints the ruling's captions; under JaldaVan a user without the system right cannot
+    ' change a line's prices or discounts (without the option he can).
+    <Fact>
+    Public Sub InvoiceMarkPrintAndPricesFollowCyteRenPeltaVikAndJaldaVan()
+        Dim staro = {GL_ROBNO, GL_PRO}
+        GL_ROBNO = 1 : GL_PRO = 1
+        Dim prava = GetUser.UserRights(gFirmaGUID)
+        Dim sistemski = prava.Sistemski
+        Try
+            SaLicencom("CyteRen", Sub() Dokumenti())
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim fak = JobsKnjizenjeTests.Pokreni(Of FaktureForm)(f, f.rpVP, f.btnVPFakture)
+                Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso fak.GVSta.RowCount = 2))
+                Assert.Equal("FR", fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_POS_SIFRAOSIGURANJA))
+                Dim ispis = Function() As List(Of String)
+                                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(fak.btnPrint)))
+                                Dim p = Application.OpenForms.OfType(Of FakturePrintForm)().Single()
+                                Dim c = Celije(Sub() Klik(p.btnPrint))
+                                p.Close()
+                                Return c
+                            End Function
+                Dim tekstovi As List(Of String) = Nothing
+                SaLicencom("CyteRen", Sub() tekstovi = ispis())
+                Assert.Contains(LR(340) & " " & LR(181), tekstovi)
+                Assert.Contains(tekstovi, Function(x) x.StartsWith("K-1") AndAlso x.EndsWith("A1"))
+                Klik(fak.btnIzmjeniZaglavlje)
+                fak.txtOznaka.Text = "OL"
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(fak.btnSnimiZag)))
+                Assert.True(SacekajDok(Function() CStr(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_POS_SIFRAOSIGURANJA)) = "OL"))
+                SaLicencom("PeltaVik", Sub() tekstovi = ispis())
+                Assert.Contains("Rješenje:", tekstovi)
+                ZatvoriPoruke(Sub() fak.Close())
+                prava.Sistemski = 0
+                For Each opcija In {"", "JaldaVan"}
+                    SaLicencom(opcija, Sub()
+                                           fak = JobsKnjizenjeTests.Pokreni(Of FaktureForm)(f, f.rpVP, f.btnVPFakture)
+                                           Assert.Equal(opcija <> "", fak.ceVPC.Properties.ReadOnly AndAlso fak.cePopustPos.Properties.ReadOnly)
+                                           ZatvoriPoruke(Sub() fak.Close())
+                                       End Sub)
+                Next
+            End Using
+        Finally
+            prava.Sistemski = sistemski
             GL_ROBNO = staro(0) : GL_PRO = staro(1)
         End Try
     End Sub
