@@ -70,8 +70,9 @@ Partial Public Class Store
         End If
         ' A goods invoice's print data (PrintFaktura, the delivery note's and warehouse order's): as a service invoice's (IspisFakture),
         ' with what the delivery note reads besides: the line's purchase price and location, the header's way of delivery
-        ' and whether it is free, the article's country of origin. The production invoice's print (PrintFaktura_UCD, under
-        ' LomPoslova) is the same with the article's form (ARTIKAL_FORM, not kept here: empty).
+        ' and whether it is free, the article's country of origin and (for a line without one) its catalogue number. The
+        ' production invoice's print (PrintFaktura_UCD, under LomPoslova) is the same with the article's form (ARTIKAL_FORM,
+        ' not kept here: empty).
         If (op.Name = "PrintFaktura" OrElse op.Name = "PrintFaktura_UCD") AndAlso op.Contract = "ICloudRM" Then
             Dim ispis = IspisFakture(firma, CInt(ulaz("FazID")))
             Dim t = ispis.Tables("Faktura")
@@ -90,6 +91,8 @@ Partial Public Class Store
                     t.Rows(i)("NC") = broj(stavke(i), "RMS_NC")
                     t.Rows(i)("RMZ_ISPORUKA_NACIN") = broj(z, "RMZ_ISPORUKA_NACIN") : t.Rows(i)("RMZ_ISPORUKA_BESPLATNA") = broj(z, "RMZ_ISPORUKA_BESPLATNA")
                     t.Rows(i)("ART_ZEMLJAPORIJEKLA") = If(a IsNot Nothing AndAlso a.Table.Columns.Contains("ART_ZEMLJAPORIJEKLA"), a("ART_ZEMLJAPORIJEKLA"), DBNull.Value)
+                    ' The article's catalogue number as the article keeps it (the line keeps none).
+                    If Convert.ToString(t.Rows(i)("ARTIKAL_KAT")) = "" AndAlso a IsNot Nothing AndAlso a.Table.Columns.Contains("ART_KATBR") Then t.Rows(i)("ARTIKAL_KAT") = Convert.ToString(a("ART_KATBR"))
                 Next
             End SyncLock
             Lokacije(firma, t)
