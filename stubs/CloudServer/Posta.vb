@@ -1,6 +1,3 @@
-Imports System.IO
-Imports System.Net.Mail
-
 ' Stand-in cloud server: the reports' mail service (CloudReports OpenReportCloud_SendMail: the templates' notices of
 ' FaktureSchedule, an invoice's electronic e-mail of FaktureForm). The mail goes out as the service's SMTP client sends it,
 ' here to a pickup folder (Store.PostaFolder: CloudServer/Posta under the user's local application data), one .eml file a
@@ -8,6 +5,9 @@ Imports System.Net.Mail
 ' of xCC (";" between them), with the subject and the HTML body sent. The report itself (DXReportName with its arguments,
 ' as PDFName) is not made here (the server has no report engine): the mail goes without it. Without a sender, or with an
 ' address that is none, nothing is sent and the answer's sMessage says why.
+Imports System.IO
+Imports System.Net.Mail
+
 Partial Public Class Store
 
     ''' <summary>The folder the mails are delivered to.</summary>
