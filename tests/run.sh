@@ -70,7 +70,10 @@ for x in glob.glob(sys.argv[1] + '/*.xml'):
     a = ET.parse(x).getroot().find('assembly')
     p += int(a.get('passed')); f += int(a.get('failed')) + int(a.get('errors', 0)); s += int(a.get('skipped'))
     for t in a.iter('test'):
-        if t.get('result') == 'Fail': print('failed:', t.get('name'))
+        if t.get('result') == 'Fail':
+            print('failed:', t.get('name'))
+            for k in ('message', 'stack-trace'):  # the first lines of why, for a log that keeps only its tail
+                for l in (t.findtext('failure/' + k) or '').strip().splitlines()[:6]: print('   ', l.strip()[:300])
 print(f"{p} passed, {f} failed, {s} skipped")
 PY
 [ -z "$bad" ] || echo "classes failed:$bad"
