@@ -47,19 +47,6 @@ Public Class JobsLicenca2Tests
         Return t
     End Function
 
-    ''' <summary>Runs the job with the licence options granted (as the licence server's answer would), then takes them back.</summary>
-    Private Shared Sub SaLicencom(ByVal opcije As String(), ByVal posao As Action)
-        Dim skup = CType(GetType(MainForm).Assembly.GetType("LineWin.modMain").GetField("mLicenceOpcije", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), HashSet(Of String))
-        Dim dodane = opcije.Where(Function(o) skup.Add(o)).ToList()
-        Try
-            posao()
-        Finally
-            For Each o In dodane
-                skup.Remove(o)
-            Next
-        End Try
-    End Sub
-
     Private Shared Function Ucitaj(Of T As Form)(ByVal forma As T) As T
         GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(forma, New Object() {EventArgs.Empty})
         Return forma
@@ -98,7 +85,7 @@ Public Class JobsLicenca2Tests
     ' list's minimum margin of 30 % (1.10) is raised to it (MABO: 1.30), A2's (no minimum) stays at 2.10; the lines are kept so.
     <Fact>
     Public Sub CalculationLineTakesThePriceListsPurchasePriceAndMinimumMargin()
-        SaLicencom({"PRIBEZA", "MABO", "Quararix"},
+        JobsLicencaTests.SaLicencom({"PRIBEZA", "MABO", "Quararix"},
             Sub()
                 Using f As New MainForm
                     Dim h = f.Handle
@@ -139,7 +126,7 @@ Public Class JobsLicenca2Tests
     Public Sub ExtendedJournalEntryOffersTheFlexPeriodsAndKeepsTheChosenOne()
         JobsGKTests.SifreZaNalog()
         classGKDnevni.cachoGKMaster_CreateStructure()
-        SaLicencom({"ZENDELOR"},
+        JobsLicencaTests.SaLicencom({"ZENDELOR"},
             Sub()
                 Using f As New MainForm
                     Dim h = f.Handle
@@ -179,7 +166,7 @@ Public Class JobsLicenca2Tests
     ' the net value (709) in place of the currency (710).
     <Fact>
     Public Sub SupplierOrderPrintsUnderZENDELOR()
-        SaLicencom({"ZENDELOR"},
+        JobsLicencaTests.SaLicencom({"ZENDELOR"},
             Sub()
                 Using f As New MainForm
                     Dim h = f.Handle
@@ -211,7 +198,7 @@ Public Class JobsLicenca2Tests
     ' opens the export's period screen (UpitnaDatumiForm 3000).
     <Fact>
     Public Sub ContractsOfferTheIQVIAExportUnderZENDELOR()
-        SaLicencom({"ZENDELOR"},
+        JobsLicencaTests.SaLicencom({"ZENDELOR"},
             Sub()
                 Using f As New MainForm
                     Dim h = f.Handle

@@ -30,15 +30,7 @@ Public Class JobsLicenca3Tests
 
     ''' <summary>Runs the job with the licence options granted (as the licence server's answer would), then takes them back.</summary>
     Private Shared Sub SaLicencom(ByVal posao As Action, ParamArray opcije As String())
-        Dim skup = CType(GetType(MainForm).Assembly.GetType("LineWin.modMain").GetField("mLicenceOpcije", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), HashSet(Of String))
-        Dim dodane = opcije.Where(Function(o) skup.Add(o)).ToList()
-        Try
-            posao()
-        Finally
-            For Each o In dodane
-                skup.Remove(o)
-            Next
-        End Try
+        JobsLicencaTests.SaLicencom(opcije, posao)
     End Sub
 
     ''' <summary>Whether the screen shows the control once it is shown itself (Mono's own flag; Visible is False on a hidden screen).</summary>

@@ -54,18 +54,6 @@ Public Class JobsLicenca4Tests
         Return t
     End Function
 
-    ''' <summary>Runs the job with the licence option granted (as the licence server's answer would), then takes it back.</summary>
-    Private Shared Sub SaLicencom(ByVal opcija As String, ByVal posao As Action)
-        Dim opcije = CType(GetType(MainForm).Assembly.GetType("LineWin.modMain").GetField("mLicenceOpcije", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), HashSet(Of String))
-        Dim imala = opcije.Contains(opcija)
-        opcije.Add(opcija)
-        Try
-            posao()
-        Finally
-            If Not imala Then opcije.Remove(opcija)
-        End Try
-    End Sub
-
     Private Shared Function Ucitaj(Of T As Form)(ByVal forma As T) As T
         GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(forma, New Object() {EventArgs.Empty})
         Return forma
@@ -127,7 +115,7 @@ Public Class JobsLicenca4Tests
                                        classPartneri.QueuePartneri(1)
                                        Return classPartneri.cachePartneri.Columns.Contains("P_EMAIL") AndAlso classPartneri.cachePartneri.Rows.Find("K1") IsNot Nothing
                                    End Function))
-            SaLicencom("ElektronskeFakture",
+            JobsLicencaTests.SaLicencom("ElektronskeFakture",
                 Sub()
                     Using f As New MainForm
                         Dim h = f.Handle
@@ -147,7 +135,7 @@ Public Class JobsLicenca4Tests
                     End Using
                 End Sub)
             Dokumenti()
-            SaLicencom("ElektronskeFakture",
+            JobsLicencaTests.SaLicencom("ElektronskeFakture",
                 Sub()
                     Using f As New MainForm
                         Dim h = f.Handle
@@ -245,7 +233,7 @@ Public Class JobsLicenca4Tests
         Dim prava = GetUser.UserRights(gFirmaGUID)
         Dim sistemski = prava.Sistemski
         Try
-            SaLicencom("CyteRen", Sub() Dokumenti())
+            JobsLicencaTests.SaLicencom("CyteRen", Sub() Dokumenti())
             Using f As New MainForm
                 Dim h = f.Handle
                 Dim fak = JobsKnjizenjeTests.Pokreni(Of FaktureForm)(f, f.rpVP, f.btnVPFakture)
@@ -259,19 +247,19 @@ Public Class JobsLicenca4Tests
                                 Return c
                             End Function
                 Dim tekstovi As List(Of String) = Nothing
-                SaLicencom("CyteRen", Sub() tekstovi = ispis())
+                JobsLicencaTests.SaLicencom("CyteRen", Sub() tekstovi = ispis())
                 Assert.Contains(LR(340) & " " & LR(181), tekstovi)
                 Assert.Contains(tekstovi, Function(x) x.StartsWith("K-1") AndAlso x.EndsWith("A1"))
                 Klik(fak.btnIzmjeniZaglavlje)
                 fak.txtOznaka.Text = "OL"
                 Assert.Equal(0, ZatvoriPoruke(Sub() Klik(fak.btnSnimiZag)))
                 Assert.True(SacekajDok(Function() CStr(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_POS_SIFRAOSIGURANJA)) = "OL"))
-                SaLicencom("PeltaVik", Sub() tekstovi = ispis())
+                JobsLicencaTests.SaLicencom("PeltaVik", Sub() tekstovi = ispis())
                 Assert.Contains("Rješenje:", tekstovi)
                 ZatvoriPoruke(Sub() fak.Close())
                 prava.Sistemski = 0
                 For Each opcija In {"", "JaldaVan"}
-                    SaLicencom(opcija, Sub()
+                    JobsLicencaTests.SaLicencom(opcija, Sub()
                                            fak = JobsKnjizenjeTests.Pokreni(Of FaktureForm)(f, f.rpVP, f.btnVPFakture)
                                            Assert.Equal(opcija <> "", fak.ceVPC.Properties.ReadOnly AndAlso fak.cePopustPos.Properties.ReadOnly)
                                            ZatvoriPoruke(Sub() fak.Close())

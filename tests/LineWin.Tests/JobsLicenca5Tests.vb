@@ -34,18 +34,6 @@ Public Class JobsLicenca5Tests
         server.Stop()
     End Sub
 
-    ''' <summary>Runs the job with the licence option granted (as the licence server's answer would), then takes it back.</summary>
-    Private Shared Sub SaLicencom(ByVal opcija As String, ByVal posao As Action)
-        Dim opcije = CType(GetType(MainForm).Assembly.GetType("LineWin.modMain").GetField("mLicenceOpcije", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), HashSet(Of String))
-        Dim imala = opcije.Contains(opcija)
-        opcije.Add(opcija)
-        Try
-            posao()
-        Finally
-            If Not imala Then opcije.Remove(opcija)
-        End Try
-    End Sub
-
     ''' <summary>A bar command of the till as a person presses it (the stand-in bar item raises its ItemClick).</summary>
     Private Shared Sub Pritisni(ByVal stavka As DevExpress.XtraBars.BarItem)
         stavka.GetType().GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(stavka, New Object() {Nothing})
@@ -69,7 +57,7 @@ Public Class JobsLicenca5Tests
             kasa.ceKolicina.EditValue = 2D
             JobsPOSTests.Unesi(kasa.txtSifra, "A2")
             Assert.Equal(1, ZatvoriPoruke(Sub() Pritisni(kasa.btnIzMemorije)))
-            SaLicencom("PotrosackeKartice",
+            JobsLicencaTests.SaLicencom("PotrosackeKartice",
                 Sub()
                     Assert.Equal(0, ZatvoriPoruke(Sub() Pritisni(kasa.btnUMemoriju)))
                     Assert.Empty(stavke())
@@ -77,7 +65,7 @@ Public Class JobsLicenca5Tests
                     Assert.Equal(0, ZatvoriPoruke(Sub() Pritisni(kasa.btnIzMemorije)))
                     Assert.Equal({"A1|1", "A2|2"}, stavke())
                     Assert.Equal(FormatNumber(4D, 2), kasa.lblZbir.Text)
-                    SaLicencom("LoyaltyTabCO", Sub() Pritisni(kasa.btnUMemoriju))
+                    JobsLicencaTests.SaLicencom("LoyaltyTabCO", Sub() Pritisni(kasa.btnUMemoriju))
                     Assert.Equal({"Klub Potrošača", "AliceBlue"}, {kasa.btnLyonessReminder.Text, kasa.btnLyonessReminder.Appearance.BackColor.Name})
                 End Sub)
             Pritisni(kasa.btnIzMemorije)
@@ -127,7 +115,7 @@ Public Class JobsLicenca5Tests
                             End Sub
                 Assert.Equal(1, ZatvoriPoruke(Sub() unesi("A1", "S-1", 1D)))
                 Assert.Equal(0, s.gvSerBr2.RowCount)
-                SaLicencom("CipeleSlobodno",
+                JobsLicencaTests.SaLicencom("CipeleSlobodno",
                     Sub()
                         Assert.Equal(0, ZatvoriPoruke(Sub()
                                                           unesi("A1", "S-1", 1D)

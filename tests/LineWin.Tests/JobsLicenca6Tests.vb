@@ -46,18 +46,6 @@ Public Class JobsLicenca6Tests
         JobsUpitiTests.Ucitaj()
     End Sub
 
-    ''' <summary>Runs the job with the licence option granted (as the licence server's answer would), then takes it back.</summary>
-    Private Shared Sub SaLicencom(ByVal opcija As String, ByVal posao As Action)
-        Dim opcije = CType(GetType(MainForm).Assembly.GetType("LineWin.modMain").GetField("mLicenceOpcije", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), HashSet(Of String))
-        Dim imala = opcije.Contains(opcija)
-        opcije.Add(opcija)
-        Try
-            posao()
-        Finally
-            If Not imala Then opcije.Remove(opcija)
-        End Try
-    End Sub
-
     ''' <summary>The main window shown as the program starts it for the signed-in user (its start sets the licence, so a test grants its
     ''' option after it); a field shown only under the licence is then visible.</summary>
     Private Function Glavna() As MainForm
@@ -92,7 +80,7 @@ Public Class JobsLicenca6Tests
     Public Sub CardsAndStockListNameTheReplacementCodeUnderLomPoslova()
         Pokreni()
         JobsUpitiTests.Dokumenti()
-        SaLicencom("LomPoslova",
+        JobsLicencaTests.SaLicencom("LomPoslova",
             Sub()
                 Using f As New MainForm
                     Dim h = f.Handle
@@ -139,7 +127,7 @@ Public Class JobsLicenca6Tests
     Public Sub WorkOrderKeepsTheLabourPriceAndPieceCountUnderLomPoslova()
         Pokreni()
         Dim f = Glavna()
-        SaLicencom("LomPoslova",
+        JobsLicencaTests.SaLicencom("LomPoslova",
             Sub()
                 Dim r = Otvori(Of RadniNalogForm)(f, f.rpPRO, f.btnPRORadniNalozi)
                 Assert.True(JobsProizvodnjaTests.Ucitan(r))
@@ -219,7 +207,7 @@ Public Class JobsLicenca6Tests
         Using f As New MainForm
             Dim h = f.Handle
             Dim fak = Faktura(f, f.rpPRO, f.btnPROFakture)
-            SaLicencom("LomPoslova",
+            JobsLicencaTests.SaLicencom("LomPoslova",
                 Sub()
                     fak.GVSta.FocusedRowHandle = fak.GVSta.LocateByValue(0, fak.colRMS_SIFRA, "A1")
                     ZatvoriPoruke(Sub() Klik(fak.btnIzmjeniStavku))
@@ -237,7 +225,7 @@ Public Class JobsLicenca6Tests
                     Assert.DoesNotContain(FormatNumber(0, 2), red)
                 End Sub)
             Assert.Contains("Isporuka do petka", Ispis(fak, 3S))
-            SaLicencom("SofaMM", Sub() Assert.DoesNotContain("Isporuka do petka", Ispis(fak, 3S)))
+            JobsLicencaTests.SaLicencom("SofaMM", Sub() Assert.DoesNotContain("Isporuka do petka", Ispis(fak, 3S)))
             ZatvoriPoruke(Sub() fak.Close())
         End Using
     End Sub
@@ -259,7 +247,7 @@ Public Class JobsLicenca6Tests
         server.Start()
         JobsDokumenti2Tests.Sifre()
         JobsDokumenti2Tests.Narudzba()
-        SaLicencom("Braravik",
+        JobsLicencaTests.SaLicencom("Braravik",
             Sub()
                 Using f As New MainForm
                     Dim h = f.Handle
@@ -287,7 +275,7 @@ Public Class JobsLicenca6Tests
         Dim f As New MainForm
         Dim h = f.Handle
         Dim opcija = Function(a As ArtikliForm, id As Integer) CType(a.cboOpcije.Properties.DataSource, DataTable).Select("ID = " & id).Select(Function(r) r("ID")).SingleOrDefault()
-        SaLicencom("LomPoslova",
+        JobsLicencaTests.SaLicencom("LomPoslova",
             Sub()
                 Dim a = Ucitaj(Otvori(Of ArtikliForm)(f, f.rpSIF, f.SIFArtikli))
                 a.cboOpcije.EditValue = opcija(a, 10)
@@ -297,7 +285,7 @@ Public Class JobsLicenca6Tests
                 Klik(a.btnOtkazImport)
                 a.Close()
             End Sub)
-        SaLicencom("SofaMM",
+        JobsLicencaTests.SaLicencom("SofaMM",
             Sub()
                 Dim a = Ucitaj(Otvori(Of ArtikliForm)(f, f.rpSIF, f.SIFArtikli))
                 Assert.Null(opcija(a, 9))
@@ -325,7 +313,7 @@ Public Class JobsLicenca6Tests
     Public Sub CalculationLineKeepsTheCoefficientUnderLomPoslova()
         Pokreni()
         Dim f = Glavna()
-        SaLicencom("LomPoslova",
+        JobsLicencaTests.SaLicencom("LomPoslova",
             Sub()
                 Dim k = Otvori(Of KalkulacijeForm)(f, f.rpVP, f.btnVPKalkulacije)
                 Assert.True(SacekajDok(Function() k.GCZag.DataSource IsNot Nothing))

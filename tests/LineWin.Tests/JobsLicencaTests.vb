@@ -48,16 +48,21 @@ Public Class JobsLicencaTests
         Return t
     End Function
 
-    ''' <summary>Runs the job with the licence option granted (as the licence server's answer would), then takes it back.</summary>
-    Private Shared Sub SaLicencom(ByVal opcija As String, ByVal posao As Action)
-        Dim opcije = CType(GetType(MainForm).Assembly.GetType("LineWin.modMain").GetField("mLicenceOpcije", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), HashSet(Of String))
-        Dim imala = opcije.Contains(opcija)
-        opcije.Add(opcija)
+    ''' <summary>Runs the job with the licence options granted (as the licence server's answer would), then takes back those it added.</summary>
+    Friend Shared Sub SaLicencom(ByVal opcije As String(), ByVal posao As Action)
+        Dim skup = CType(GetType(MainForm).Assembly.GetType("LineWin.modMain").GetField("mLicenceOpcije", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), HashSet(Of String))
+        Dim dodane = opcije.Where(Function(o) skup.Add(o)).ToList()
         Try
             posao()
         Finally
-            If Not imala Then opcije.Remove(opcija)
+            For Each o In dodane
+                skup.Remove(o)
+            Next
         End Try
+    End Sub
+
+    Friend Shared Sub SaLicencom(ByVal opcija As String, ByVal posao As Action)
+        SaLicencom({opcija}, posao)
     End Sub
 
     Private Shared Function Ucitaj(Of T As Form)(ByVal forma As T) As T

@@ -121,18 +121,6 @@ Public Class JobsListeRM3Tests
         End Using
     End Sub
 
-    ''' <summary>Runs the job with the licence option granted (as JobsLicencaTests.SaLicencom), then takes it back.</summary>
-    Private Shared Sub SaLicencom(ByVal opcija As String, ByVal posao As Action)
-        Dim opcije = CType(GetType(MainForm).Assembly.GetType("LineWin.modMain").GetField("mLicenceOpcije", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), HashSet(Of String))
-        Dim imala = opcije.Contains(opcija)
-        opcije.Add(opcija)
-        Try
-            posao()
-        Finally
-            If Not imala Then opcije.Remove(opcija)
-        End Try
-    End Sub
-
     ' A transfer's calculation (VP Prijenosnice -> btnPrintKalkulacijaPrijenosnica, RMPrijenosnicaKalkReport: its sort sent
     ' encrypted to PRI_PrintIzvjestaje) from warehouse 1 to 4: with no lines nothing prints; A1 Mlijeko 3 and A2 Hljeb 4 sorted
     ' by name print Hljeb first; under Braravik each line's catalogue column is its description in the issuing warehouse's
@@ -182,7 +170,7 @@ Public Class JobsListeRM3Tests
                 p.GVSta.Columns.Cast(Of DevExpress.XtraGrid.Columns.GridColumn)().First(Function(c) c.FieldName = "ART_NAZIV").SortOrder = DevExpress.Data.ColumnSortOrder.Ascending
                 Dim tekst = JobsBezMenija2Tests.TekstPregleda(Sub() JobsStalnaTests.KlikStavke(p.btnPrintKalkulacijaPrijenosnica))
                 Assert.True(tekst.IndexOf("Hljeb") >= 0 AndAlso tekst.IndexOf("Hljeb") < tekst.IndexOf("Mlijeko"), tekst)
-                SaLicencom("Braravik", Sub()
+                JobsLicencaTests.SaLicencom("Braravik", Sub()
                                            tekst = JobsBezMenija2Tests.TekstPregleda(Sub() JobsStalnaTests.KlikStavke(p.btnPrintKalkulacijaPrijenosnica))
                                        End Sub)
                 Assert.True(tekst.IndexOf("Opis 1") >= 0 AndAlso tekst.IndexOf("Mlijeko") >= 0 AndAlso tekst.IndexOf("Mlijeko") < tekst.IndexOf("Hljeb") AndAlso tekst.IndexOf("Opis 2") >= 0, tekst)
