@@ -184,7 +184,12 @@ Public Class JobsListeGKTests
                                                            End Sub))
             Assert.Equal({"P1:DOK-5:50", "P1:DOK-3:300"}, racuni)
             Assert.Equal({"50.00", "300.00", "350.00"}, zatvoreni)
-            Dim linije = classGKDnevni.PopulateGrid("10", "11", CShort(Now.Year), 0).Rows.Cast(Of DataRow)().Where(Function(r) CStr(r("GKM_NALOG")) = "11").Select(Function(r) r("GKM_PARTNER") & ":" & r("GKM_KONTO") & ":" & r("GKM_DOK") & ":" & CDec(r("GKM_POTRAZUJE")).ToString("0"))
+            ' Each closed invoice's line is saved on a thread of its own (GKDnevniForm.SnimiStavkuThreadStart): both are waited for.
+            Dim linije As List(Of String) = Nothing
+            SacekajDok(Function()
+                           linije = classGKDnevni.PopulateGrid("10", "11", CShort(Now.Year), 0).Rows.Cast(Of DataRow)().Where(Function(r) CStr(r("GKM_NALOG")) = "11").Select(Function(r) CStr(r("GKM_PARTNER") & ":" & r("GKM_KONTO") & ":" & r("GKM_DOK") & ":" & CDec(r("GKM_POTRAZUJE")).ToString("0"))).ToList()
+                           Return linije.Count >= 2
+                       End Function)
             Assert.Equal({"P1:2110:DOK-3:300", "P1:2110:DOK-5:50"}, linije.OrderBy(Function(x) x))
             s.Close()
             d.Close()
