@@ -172,6 +172,7 @@ Partial Public Class Store
         ' A read of a family's zipped bytes (Materijal_PopulateGrid_Byte) reads the family (Materijal), unless the bytes' own family is kept.
         If porodica.EndsWith("_Byte", StringComparison.OrdinalIgnoreCase) AndAlso Kept(firma, porodica, False) Is Nothing Then porodica = porodica.Substring(0, porodica.Length - 5)
         Dim licencirano = Me.Licencirano(op, firma, ulaz) : If licencirano IsNot Nothing Then Return licencirano ' jobs opened only under a licence option (Licencirano.vb)
+        Dim iqvia = Me.FZO(op, firma, ulaz) : If iqvia IsNot Nothing Then Return iqvia ' the IQVIA export's files (FZO.vb)
         Dim posta = Me.Posta(op, firma, ulaz) : If posta IsNot Nothing Then Return posta ' the reports' mail service (Posta.vb)
         ' The fixed assets' computed answers (journal jobs, inquiries, inventories) and the volunteers' items (Stalna.vb).
         Dim stalna = StalnaSredstva(op, firma, ulaz) : If stalna IsNot Nothing Then Return stalna
