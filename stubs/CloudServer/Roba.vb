@@ -166,7 +166,7 @@ Partial Public Class Store
     End Function
 
     ''' <summary>A transfer's receiving side: for a header, its copy in the receiving warehouse (sent as RMZ_ISPORUKA_BROJ), for a
-    ''' line, the incoming line the program sends with it (table Stavka2); kept once (later saves replace it), gives its id.</summary>
+    ''' line, the incoming line the program sends with it (xDS, its one table: a copy of the lines' table); kept once (later saves replace it), gives its id.</summary>
     Private Shared Function Prijem(ds As DataSet, t As DataTable, red As DataRow, ulaz As Dictionary(Of String, Object)) As Integer
         Dim drugi As DataRow
         Dim par = If(t.TableName = "tblRMZag", "RMZ_OTAC_ID", "RMS_OTACID")
@@ -175,7 +175,7 @@ Partial Public Class Store
             drugi.ItemArray = red.ItemArray
             drugi("RMZ_SKLADISTE") = red("RMZ_ISPORUKA_BROJ") : drugi("RMZ_ISPORUKA_BROJ") = red("RMZ_SKLADISTE") : drugi("RMZ_OTAC_ID") = red("RMZ_ID")
         Else
-            Dim stavka = ulaz.Values.OfType(Of DataSet)().Select(Function(x) x.Tables("Stavka2")).FirstOrDefault(Function(x) x IsNot Nothing AndAlso x.Rows.Count > 0)
+            Dim stavka = ulaz.Values.OfType(Of DataSet)().Select(Function(x) If(x.Tables.Count > 0, x.Tables(0), Nothing)).FirstOrDefault(Function(x) x IsNot Nothing AndAlso x.Rows.Count > 0)
             drugi = t.NewRow()
             If stavka IsNot Nothing Then
                 For Each c As DataColumn In stavka.Columns
