@@ -112,6 +112,8 @@ Partial Public Class NarudzbeDobavForm
         Else
             clZag.IzmjeniDataRow(clZag, GVZag.GetDataRow(myFazRowIndex))
         End If
+        ' As the calculation's save: the chosen contract's lines price the lines entered next.
+        If gOnlineOffLine = 1 AndAlso CInt(NullToNula(GLETenderi.EditValue)) <> 0 Then NapuniUgovorneStavke(CInt(GLETenderi.EditValue))
         Return True
     End Function
 

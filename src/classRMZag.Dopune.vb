@@ -638,7 +638,7 @@ Partial Public Class classRMZag
         Dim sOdgovor As String = ""
         Dim wSVC As CloudRMServisi.CloudRMServisiClient = KlijentRMServisi()
         Try
-            dt = wSVC.Tenderi_LoadSta(gFirmaGUID, zaTender, sOdgovor)
+            dt = wSVC.Tenderi_PopulateGridSta(gFirmaGUID, zaTender, sOdgovor) ' the contract's lines (Tenderi_LoadSta is one line by its id)
             wSVC.Close()
         Catch ex As Exception
             wSVC.Abort()

@@ -157,6 +157,7 @@ Partial Public Class Store
         If op.Name.StartsWith("Tenderi_") Then porodica = If(op.Name.EndsWith("Sta"), "TenderiSta", "TenderiZag")
         If op.Name = "Tenderi_PopulateGridSta" Then ulaz("UG_ID") = ulaz("ID")
         If op.Name = "Tenderi_PopulateGridZag" Then Return Ugovori(op, ulaz)
+        If op.Name = "PopulateTenderiZaRobno" Then Return TenderiZaRobno(op, ulaz) ' a document's contract look-up (Tenderi.vb)
         ' The real-estate objects and the hotel's properties share their operations' names: kept apart.
         If op.Contract = "ICloudReal" AndAlso porodica = "Objekti" Then porodica = "RealObjekti"
         ' The norms' screen reads each of its lists under its own name (Norme_PopulateGridVrsteRadova, _Rad, _Materijal, _Masine);
