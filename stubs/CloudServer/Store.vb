@@ -199,6 +199,7 @@ Partial Public Class Store
         ' The consolidated supplier order made from the customer orders and the supplier order's proposing wizards (Narudzbe.vb).
         Dim zbirne = ZbirneNarudzbe(op, firma, ulaz) : If zbirne IsNot Nothing Then Return zbirne
         Dim izvjestaj2 = Izvjestaji2(op, firma, ulaz) : If izvjestaj2 IsNot Nothing Then Return izvjestaj2 ' The posted orders' lines and the articles' sales (Izvjestaji2.vb).
+        Dim nalogIspis = IspisRadnogNaloga(op, firma, ulaz) : If nalogIspis IsNot Nothing Then Return nalogIspis ' a work order's prints (RadniNalozi.vb)
         Dim sortirani = IspisListe(op, firma, ulaz) : If sortirani IsNot Nothing Then Return sortirani ' a document's lines in the encrypted sort sent: labels, levelling (IspisListe.vb)
         Dim podforma = Podforme(op, firma, ulaz) : If podforma IsNot Nothing Then Return podforma ' the documents' sub-dialogs (Podforme.vb)
         Dim podforma3 = Podforme3(op, firma, ulaz) : If podforma3 IsNot Nothing Then Return podforma3 ' the payment orders' sub-dialogs (Podforme3.vb)
