@@ -10,7 +10,7 @@ Imports LineWin
 Public Class JobsListeRM4Tests
     Implements IDisposable
 
-    Private ReadOnly server As CloudServer.Server
+    Private server As CloudServer.Server
     Private ReadOnly staro As Integer()
 
     Public Sub New()
@@ -100,6 +100,29 @@ Public Class JobsListeRM4Tests
             tekst = JobsBezMenija2Tests.TekstPregleda(Sub() JobsStalnaTests.KlikStavke(r.btnPrintTrebovanje))
             Assert.True(tekst.IndexOf("Hljeb") >= 0 AndAlso tekst.IndexOf("Sol") >= 0 AndAlso Not tekst.Contains("Mlijeko") AndAlso Not tekst.Contains("Secer"), tekst)
             ZatvoriPoruke(Sub() r.Close())
+        End Using
+    End Sub
+
+    ' The retail calculation's KCM form (MP Kalkulacije -> btnPrintObrazacKCV_KCM: ObrazacKCM, the retail branch beside
+    ' JobsListeRM3Tests' KCV, its sort sent encrypted to PrintReportsKalkulacija) of JobsInventureTests' calculation on its seed (A1
+    ' Mlijeko, A2 Hljeb in store 2) with the lines sorted by name descending: Mlijeko prints before Hljeb.
+    <Fact>
+    Public Sub RetailCalculationsKCMFormFollowsTheSortSent()
+        server.Stop()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, JobsInventureTests.Podaci(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+        JobsInventureTests.Ucitaj()
+        Using f As New MainForm
+            Dim h = f.Handle
+            JobsInventureTests.Kalkulacija(f)
+            Dim k = Otvori(Of KalkulacijeForm)(f, f.rpMP, f.btnMPKalkulacije)
+            JobsInventureTests.Ucitana(k)
+            Assert.True(SacekajDok(Function() k.GVZag.RowCount = 1 AndAlso k.GVSta.RowCount = 2))
+            k.GVSta.Columns.Cast(Of DevExpress.XtraGrid.Columns.GridColumn)().First(Function(c) c.FieldName = "ART_NAZIV").SortOrder = DevExpress.Data.ColumnSortOrder.Descending
+            Dim tekst = JobsBezMenija2Tests.TekstPregleda(Sub() JobsStalnaTests.KlikStavke(k.btnPrintObrazacKCV_KCM))
+            Assert.Contains("Obrazac KCM", tekst)
+            Assert.True(tekst.IndexOf("Hljeb") >= 0 AndAlso tekst.IndexOf("Mlijeko") < tekst.IndexOf("Hljeb") AndAlso tekst.IndexOf("Mlijeko") >= 0, tekst)
+            ZatvoriPoruke(Sub() k.Close())
         End Using
     End Sub
 
