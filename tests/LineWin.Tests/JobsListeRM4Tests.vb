@@ -6,7 +6,7 @@ Imports LineWin
 ' The production work order's prints (PRO Radni nalozi, RadniNalogForm: RMRadniNalogReport, its sort sent encrypted to
 ' CloudRM Report_RadniNalog), run from the main window against the stand-in cloud server (stubs/CloudServer), which reads
 ' the sort with the program's own DecryptString and answers from the work orders it keeps. The seed is JobsUpitiTests'
-' with two more articles priced in production warehouse 3 (A3 Sol, A4 Secer).
+' with two more articles priced in production warehouse 3 (A3 Sol, A4 Secer). And the retail calculation's KCM form.
 Public Class JobsListeRM4Tests
     Implements IDisposable
 
