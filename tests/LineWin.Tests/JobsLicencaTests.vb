@@ -71,7 +71,7 @@ Public Class JobsLicencaTests
     End Function
 
     ''' <summary>A field as a person fills it: the text, then leaving the field (Validating, Validated).</summary>
-    Private Shared Sub Unesi(ByVal polje As Control, ByVal tekst As String)
+    Friend Shared Sub Unesi(ByVal polje As Control, ByVal tekst As String)
         polje.Text = tekst
         Dim e As New System.ComponentModel.CancelEventArgs()
         ZatvoriPoruke(Sub()

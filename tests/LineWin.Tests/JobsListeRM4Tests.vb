@@ -38,15 +38,6 @@ Public Class JobsListeRM4Tests
         GL_ROBNO = staro(0) : GL_PRO = staro(1)
     End Sub
 
-    Private Shared Sub Unesi(ByVal polje As Control, ByVal tekst As String)
-        polje.Text = tekst
-        Dim e As New System.ComponentModel.CancelEventArgs()
-        ZatvoriPoruke(Sub()
-                          GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(polje, New Object() {e})
-                          If Not e.Cancel Then GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(polje, New Object() {EventArgs.Empty})
-                      End Sub)
-    End Sub
-
     ''' <summary>A new work order of warehouse 3 with the product A1 (10), saved.</summary>
     Private Shared Sub Nalog(ByVal r As RadniNalogForm, ByVal broj As String)
         ZatvoriPoruke(Sub() Klik(r.btnNovoZaglavlje))
@@ -62,9 +53,9 @@ Public Class JobsListeRM4Tests
     Private Shared Sub Stavke(ByVal r As RadniNalogForm, ParamArray ByVal materijal As Object()())
         For Each s In materijal
             ZatvoriPoruke(Sub() Klik(r.btnNovaStavka))
-            Unesi(r.txtSifra, CStr(s(0)))
+            JobsLicencaTests.Unesi(r.txtSifra, CStr(s(0)))
             r.ceKolicina.EditValue = s(1)
-            Unesi(r.ceKolicina, CStr(s(1)))
+            JobsLicencaTests.Unesi(r.ceKolicina, CStr(s(1)))
             r.LookUpZaSifru.EditValue = CType(r.LookUpZaSifru.Properties.DataSource, DataTable).Rows(0)("RMS_ID")
             ZatvoriPoruke(Sub() Klik(r.btnSnimiSta))
         Next
