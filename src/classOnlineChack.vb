@@ -1,4 +1,4 @@
-Imports System.Threading
+﻿Imports System.Threading
 Imports System.ServiceModel
 
 ''' <summary>
@@ -39,6 +39,9 @@ Class classOnlineChack
         ' A slow answer does not start a second check beside it.
         If Interlocked.Exchange(_uToku, 1) = 1 Then Exit Sub
         Try
+            ' The check belongs to its main window: once that is closed, it stops.
+            If _clientApp Is Nothing OrElse _clientApp.IsDisposed Then ZaustaviTajmer()
+            If _zaustavljen Then Exit Sub
             Dim verzija As String = String.Empty
             Dim client As New CloudCommon.CloudCommonClient
             client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
@@ -51,7 +54,7 @@ Class classOnlineChack
                 client.Abort()
                 verzija = Nothing
             End Try
-            If _zaustavljen Then Exit Sub
+            If _zaustavljen OrElse _clientApp.IsDisposed Then Exit Sub
 
             Dim status As Int16
             Dim poruka As String
