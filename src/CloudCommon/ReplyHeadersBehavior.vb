@@ -1,7 +1,8 @@
 ' Mono 6.8 reads no MessageHeader members of an XmlSerializer reply (its XmlMessagesFormatter returns no header
 ' objects), so RobnoResponse.retDS and the other reply headers of the XmlSerializerFormat contracts came back as
 ' Nothing. This endpoint behavior, named in app.config for every client endpoint, wraps the formatter Mono has
-' already chosen for an operation whose reply carries headers, and fills those members from the reply's headers.
+' already chosen for each XmlSerializer operation (one message written or read at a time, see ReplyHeadersFormatter)
+' and, where the reply carries headers, fills those members from the reply's headers.
 ' The .NET Framework sets an operation's formatter only after the endpoint behaviors have run, so there the
 ' behavior finds no formatter and leaves the operation as it is.
 Option Strict Off
@@ -35,11 +36,11 @@ Public Class ReplyHeadersBehavior
             ' Only the XmlSerializer operations, chosen as Mono chooses them: by the attribute on the method.
             Dim m As MethodInfo = If(od.SyncMethod, od.BeginMethod)
             If m Is Nothing OrElse Not m.IsDefined(GetType(System.ServiceModel.XmlSerializerFormatAttribute), False) Then Continue For
+            Dim reply As MessageDescription = Nothing
             For Each md As MessageDescription In od.Messages
-                If md.Direction = MessageDirection.Output AndAlso md.MessageType IsNot Nothing AndAlso md.Headers.Count > 0 Then
-                    op.Formatter = New ReplyHeadersFormatter(op.Formatter, md)
-                End If
+                If md.Direction = MessageDirection.Output AndAlso md.MessageType IsNot Nothing AndAlso md.Headers.Count > 0 Then reply = md
             Next
+            op.Formatter = New ReplyHeadersFormatter(op.Formatter, reply)
         Next
     End Sub
 
@@ -64,10 +65,13 @@ Public Class ReplyHeadersBehavior
         End Sub
 
         ''' <summary>
-        ''' Mono compiles an operation's XML serializer at its first message, and two threads compiling at once crashed
-        ''' the runtime (SIGSEGV in TempAssembly, seen in test runs): one message is written or read at a time.
+        ''' Mono compiles an operation's XML serializer at the first message of each new client, and two threads compiling
+        ''' at once crashed the runtime (SIGSEGV in TempAssembly) or got "Invalid serialization assembly" (seen in test
+        ''' runs): one message is written or read at a time, and a header's serializer is made once. The lock is the
+        ''' XmlSerializer type itself, which any other code of the process that makes serializers can take too.
         ''' </summary>
-        Private Shared ReadOnly jedanPoJedan As New Object
+        Private Shared ReadOnly jedanPoJedan As Object = GetType(XmlSerializer)
+        Private Shared ReadOnly zaglavlja As New Dictionary(Of String, XmlSerializer)
 
         Public Function SerializeRequest(ByVal messageVersion As MessageVersion, ByVal parameters() As Object) As Message Implements IClientMessageFormatter.SerializeRequest
             SyncLock jedanPoJedan
@@ -76,21 +80,21 @@ Public Class ReplyHeadersBehavior
         End Function
 
         Public Function DeserializeReply(ByVal message As Message, ByVal parameters() As Object) As Object Implements IClientMessageFormatter.DeserializeReply
-            Dim result As Object
             SyncLock jedanPoJedan
-                result = inner.DeserializeReply(message, parameters)
+                Dim result As Object = inner.DeserializeReply(message, parameters)
+                If result Is Nothing OrElse reply Is Nothing Then Return result
+                ' Each header member is read as the element it was written as: its name and namespace
+                ' from the contract, its content by the member's type (DataTable, DataSet, String, ...).
+                For Each h As MessageHeaderDescription In reply.Headers
+                    Dim fi As FieldInfo = TryCast(h.MemberInfo, FieldInfo)
+                    Dim i As Integer = message.Headers.FindHeader(h.Name, h.Namespace)
+                    If fi Is Nothing OrElse i < 0 Then Continue For
+                    Dim kljuc As String = fi.FieldType.AssemblyQualifiedName & "|" & h.Name & "|" & h.Namespace
+                    If Not zaglavlja.ContainsKey(kljuc) Then zaglavlja(kljuc) = New XmlSerializer(fi.FieldType, New XmlRootAttribute(h.Name) With {.Namespace = h.Namespace})
+                    fi.SetValue(result, zaglavlja(kljuc).Deserialize(message.Headers.GetReaderAtHeader(i)))
+                Next
+                Return result
             End SyncLock
-            If result Is Nothing Then Return result
-            ' Each header member is read as the element it was written as: its name and namespace
-            ' from the contract, its content by the member's type (DataTable, DataSet, String, ...).
-            For Each h As MessageHeaderDescription In reply.Headers
-                Dim fi As FieldInfo = TryCast(h.MemberInfo, FieldInfo)
-                Dim i As Integer = message.Headers.FindHeader(h.Name, h.Namespace)
-                If fi Is Nothing OrElse i < 0 Then Continue For
-                Dim xs As New XmlSerializer(fi.FieldType, New XmlRootAttribute(h.Name) With {.Namespace = h.Namespace})
-                fi.SetValue(result, xs.Deserialize(message.Headers.GetReaderAtHeader(i)))
-            Next
-            Return result
         End Function
     End Class
 

@@ -43,12 +43,14 @@ Public Module Soap
 
     Private Const XSI As String = "http://www.w3.org/2001/XMLSchema-instance"
 
-    ' An XmlSerializer with its own root is built anew for every call unless it is kept.
+    ' An XmlSerializer with its own root is built anew for every call unless it is kept. It is made under the lock that
+    ' the program's service clients take to make theirs (the XmlSerializer type): Mono compiling two at once in one
+    ' process, the tests' with the server in it, crashed or failed.
     Private ReadOnly _serializeri As New Dictionary(Of String, XmlSerializer)
 
     Private Function Serializer(t As Type, ime As String, ns As String) As XmlSerializer
         Dim kljuc = t.AssemblyQualifiedName & "|" & ime & "|" & ns
-        SyncLock _serializeri
+        SyncLock GetType(XmlSerializer)
             If Not _serializeri.ContainsKey(kljuc) Then _serializeri(kljuc) = New XmlSerializer(t, New XmlRootAttribute(ime) With {.Namespace = ns})
             Return _serializeri(kljuc)
         End SyncLock
