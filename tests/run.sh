@@ -13,55 +13,96 @@ dll=tests/LineWin.Tests/bin/Debug/LineWin.Tests.dll
 out=tests/LineWin.Tests/bin/Debug/results
 rm -rf "$out" && mkdir -p "$out"
 rc=0; bad=
+# Classes run side by side (TEST_JOBS, 3 unless set) where each can have a network namespace of its own (unshare, as
+# root), since every class's stand-in server takes the port of app.config; elsewhere, or with arguments, one at a time.
+# The tests spend most of their time waiting for the program's threads and timers, so on two cores this takes about
+# half the time.
+jobs=${TEST_JOBS:-3}
+if [ $# -gt 0 ] || { [ "$jobs" -gt 1 ] && ! unshare -n ip link set lo up 2>/dev/null; }; then jobs=1; fi
+displays=()
 if [ -z "${DISPLAY:-}" ]; then
-  # One Xvfb display for the whole run, stopped at its end. Its number is one whose lock file (/tmp/.X<n>-lock) no
+  # One Xvfb display for each class running side by side (focus moving to another class's window would fire the
+  # screens' focus events), for the whole run, stopped at its end. Its number is one whose lock file (/tmp/.X<n>-lock) no
   # other server holds: Xvfb takes the lock or stops, and a number taken is passed over (Xvfb -displayfd takes no lock:
   # in a network namespace of its own it took a number another run's server had). Xvfb, inheriting SIGUSR1 ignored,
   # signals its parent when ready (as in xvfb-run); -noreset: it does not start over (signalling again) after a class.
-  n=0; xvfb=
-  trap 'kill $xvfb 2>/dev/null && wait $xvfb 2>/dev/null || true' EXIT
+  n=0; xvfbs=()
+  trap 'kill ${xvfbs[*]} 2>/dev/null && wait ${xvfbs[*]} 2>/dev/null || true' EXIT
   trap 'bereit=1' USR1
-  while [ -z "$xvfb" ] && [ $n -lt 200 ]; do
+  while [ ${#displays[@]} -lt "$jobs" ] && [ $n -lt 200 ]; do
     n=$((n + 1)); [ -e /tmp/.X$n-lock ] && continue
     bereit=0
-    (trap '' USR1; exec Xvfb :$n -screen 0 1280x1024x24 -nolisten tcp -noreset) 2>"$out/Xvfb.log" &
-    xvfb=$!
-    while [ $bereit = 0 ] && kill -0 $xvfb 2>/dev/null; do sleep 0.1; done
-    [ $bereit = 1 ] || xvfb=
+    (trap '' USR1; exec Xvfb :$n -screen 0 1280x1024x24 -nolisten tcp -noreset) 2>>"$out/Xvfb.log" &
+    x=$!
+    while [ $bereit = 0 ] && kill -0 $x 2>/dev/null; do sleep 0.1; done
+    if [ $bereit = 1 ]; then xvfbs+=($x); displays+=(:$n); fi
   done
-  [ -n "$xvfb" ] || { cat "$out/Xvfb.log"; echo "Xvfb gave no display"; exit 1; }
+  [ ${#displays[@]} -eq "$jobs" ] || { cat "$out/Xvfb.log"; echo "Xvfb gave no display"; exit 1; }
   trap - USR1
-  export DISPLAY=:$n
+  export DISPLAY=${displays[0]}
 fi
 if [ $# -gt 0 ]; then
   mono "$runner" "$dll" -noshadow -xml "$out/all.xml" "$@" || rc=$?
 else
-  for c in $(grep -ho '^Public Class [A-Za-z0-9]*Tests\b' tests/LineWin.Tests/*.vb | awk '{print $3}' | sort); do
-    # A class that hangs (a message box no test answers) is stopped after 5 minutes. A class that fails, hangs, or whose
-    # Mono process dies of a signal (the runtime's own crash, seen as a SIGSEGV while it compiles a service message's
-    # XML serializer on a worker thread), runs once more, and a Mono crash (SIGABRT/SIGSEGV) of that second run
-    # once again (seen twice in a row at a class's start) (the program's background threads race the tests now and then under load: see the README); both outputs are kept in the log. Mono now and then
-    # deadlocks unloading the tests' domain after the last test (a timer thread's abort ends in Environment.Exit): a process still there a minute
-    # after "Finished" is stopped, and its class passes when its output names no failed test.
+  # Each class has its own HOME (Mono's registry, My Documents) and temporary folder (some tests keep their files under
+  # a fixed name there), and the display of the place it runs in.
+  # A class that hangs (a message box no test answers) is stopped after 5 minutes, its threads' stacks first written to its log (SIGQUIT). A class that fails, hangs, or whose
+  # Mono process dies of a signal (the runtime's own crash, seen as a SIGSEGV while it compiles a service message's
+  # XML serializer on a worker thread), runs once more, and a Mono crash (SIGABRT/SIGSEGV) of that second run
+  # once again (seen twice in a row at a class's start) (the program's background threads race the tests now and then under load: see the README); both outputs are kept in the log. Mono now and then
+  # deadlocks, crashes or fails unloading the tests' domain after the last test (a timer thread's abort ends in Environment.Exit, "Finalization of
+  # domain timed out"): a process still there a minute after "Finished" is stopped, and such a class passes when its output names no failed test.
+  klasa() {
+    local c=$1 try r log fertig pid
+    local pre=(env HOME="$PWD/$out/home/$c" TMPDIR="$PWD/$out/home/$c/tmp" DISPLAY="$2")
+    if [ "$jobs" -gt 1 ]; then pre=(unshare -n sh -c 'ip link set lo up && exec "$@"' x "${pre[@]}"); fi
+    mkdir -p "$out/home/$c/tmp"
     for try in 1 2 3; do
       r=0; log="$out/$c.log"; fertig=0
-      setsid timeout -k 30 300 mono "$runner" "$dll" -noshadow -xml "$out/$c.xml" -class "LineWin.Tests.$c" > "$log" 2>&1 &
+      setsid timeout -s QUIT -k 30 300 "${pre[@]}" mono "$runner" "$dll" -noshadow -xml "$out/$c.xml" -class "LineWin.Tests.$c" > "$log" 2>&1 &
       pid=$!
       while kill -0 $pid 2>/dev/null; do
         sleep 2
         grep -q "^  Finished:" "$log" && fertig=$((fertig + 2))
-        if [ $fertig -gt 60 ]; then kill -TERM -- -$pid 2>/dev/null; break; fi
+        if [ $fertig -gt 60 ]; then kill -TERM -- -$pid 2>/dev/null || true; break; fi
       done
       wait $pid || r=$?
-      cat "$log"
-      if [ $fertig -gt 60 ]; then
-        if grep -q "\[FAIL\]" "$log"; then r=1; else echo "$c: passed; Mono hung unloading the tests' domain, stopped"; r=0; fi
+      cat "$log" >> "$out/$c.out"
+      if [ $fertig -gt 60 ] || { [ $r -ne 0 ] && grep -q "^  Finished:" "$log"; }; then
+        if grep -q "\[FAIL\]" "$log"; then r=1; else echo "$c: passed; Mono hung or ended (exit $r) unloading the tests' domain" >> "$out/$c.out"; r=0; fi
       fi
-      if { [ $try = 1 ] && [ $r -ne 0 ]; } || { [ $try = 2 ] && { [ $r = 134 ] || [ $r = 139 ]; }; }; then echo "$c: failed (exit $r), once more"; cp "$log" "$out/$c.$try.log"; rm -f "$out/$c.xml"
+      if { [ $try = 1 ] && [ $r -ne 0 ]; } || { [ $try = 2 ] && { [ $r = 134 ] || [ $r = 139 ]; }; }; then echo "$c: failed (exit $r), once more" >> "$out/$c.out"; cp "$log" "$out/$c.$try.log"; rm -f "$out/$c.xml"
       else break; fi
     done
-    if [ $r -ne 0 ]; then rc=$r; echo "$c: exit $r"; bad="$bad $c($r)"; fi
+    echo $r > "$out/$c.rc"
+  }
+  # Prints each class's output, and counts its exit, once the class is over.
+  fertige() {
+    local f c r
+    for f in "$out"/*.rc; do
+      [ -e "$f" ] || continue
+      c=$(basename "$f" .rc); r=$(cat "$f"); rm -f "$f"
+      cat "$out/$c.out"
+      if [ "$r" -ne 0 ]; then rc=$r; echo "$c: exit $r"; bad="$bad $c($r)"; fi
+    done
+  }
+  pids=(); platz=()
+  for c in $(grep -ho '^Public Class [A-Za-z0-9]*Tests\b' tests/LineWin.Tests/*.vb | awk '{print $3}' | sort); do
+    # The first place (and its display) whose class is over.
+    while :; do
+      frei=
+      for ((i = 0; i < jobs; i++)); do
+        if [ -z "${platz[$i]:-}" ] || ! kill -0 "${platz[$i]}" 2>/dev/null; then frei=$i; break; fi
+      done
+      [ -n "$frei" ] && break
+      sleep 1; fertige
+    done
+    fertige
+    klasa "$c" "${displays[$frei]:-$DISPLAY}" &
+    platz[$frei]=$!; pids+=($!)
   done
+  for p in "${pids[@]}"; do wait "$p" || true; done
+  fertige
 fi
 python3 - "$out" <<'PY' || true
 import sys, glob, xml.etree.ElementTree as ET
