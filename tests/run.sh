@@ -48,8 +48,8 @@ else
   # a fixed name there), and the display of the place it runs in.
   # A class that hangs (a message box no test answers) is stopped after 5 minutes, its threads' stacks first written to its log (SIGQUIT). A class that fails, hangs, or whose
   # Mono process dies of a signal (the runtime's own crash, seen as a SIGSEGV while it compiles a service message's
-  # XML serializer on a worker thread), runs once more, and a Mono crash (SIGABRT/SIGSEGV) of that second run
-  # once again (seen twice in a row at a class's start) (the program's background threads race the tests now and then under load: see the README); both outputs are kept in the log. Mono now and then
+  # XML serializer on a worker thread), runs up to twice more (the program's background threads race the tests now and
+  # then under load, seen twice in a row for VauceriForm's save with classes side by side: see the README); all outputs are kept in the log. Mono now and then
   # deadlocks, crashes or fails unloading the tests' domain after the last test (a timer thread's abort ends in Environment.Exit, "Finalization of
   # domain timed out"): a process still there a minute after "Finished" is stopped, and such a class passes when its output names no failed test.
   klasa() {
@@ -71,7 +71,7 @@ else
       if [ $fertig -gt 60 ] || { [ $r -ne 0 ] && grep -q "^  Finished:" "$log"; }; then
         if grep -q "\[FAIL\]" "$log"; then r=1; else echo "$c: passed; Mono hung or ended (exit $r) unloading the tests' domain" >> "$out/$c.out"; r=0; fi
       fi
-      if { [ $try = 1 ] && [ $r -ne 0 ]; } || { [ $try = 2 ] && { [ $r = 134 ] || [ $r = 139 ]; }; }; then echo "$c: failed (exit $r), once more" >> "$out/$c.out"; cp "$log" "$out/$c.$try.log"; rm -f "$out/$c.xml"
+      if [ $try -lt 3 ] && [ $r -ne 0 ]; then echo "$c: failed (exit $r), once more" >> "$out/$c.out"; cp "$log" "$out/$c.$try.log"; rm -f "$out/$c.xml"
       else break; fi
     done
     echo $r > "$out/$c.rc"

@@ -61,7 +61,11 @@ Public Module Soap
         Try
             If xmlFormat Then
                 Dim xs = Serializer(t, el.LocalName, el.NamespaceURI)
-                Return xs.Deserialize(New XmlNodeReader(el))
+                ' Used under the same lock: its first use reads the compiled assembly, which crashed Mono while another
+                ' thread compiled one.
+                SyncLock GetType(XmlSerializer)
+                    Return xs.Deserialize(New XmlNodeReader(el))
+                End SyncLock
             End If
             Return New DataContractSerializer(t).ReadObject(New XmlNodeReader(el), False)
         Catch ex As Exception
@@ -79,7 +83,9 @@ Public Module Soap
             w.WriteEndElement()
         ElseIf xmlFormat Then
             Dim xs = Serializer(t, ime, ns)
-            xs.Serialize(w, vrijednost)
+            SyncLock GetType(XmlSerializer)
+                xs.Serialize(w, vrijednost)
+            End SyncLock
         Else
             Dim dcs As New DataContractSerializer(t, ime, ns)
             dcs.WriteObject(w, vrijednost)
