@@ -15,8 +15,8 @@ rm -rf "$out" && mkdir -p "$out"
 rc=0; bad=
 # Classes run side by side (TEST_JOBS, 3 unless set) where each can have a network namespace of its own (unshare, as
 # root), since every class's stand-in server takes the port of app.config; elsewhere, or with arguments, one at a time.
-# The tests spend most of their time waiting for the program's threads and timers, so on two cores this takes about
-# half the time.
+# The tests spend most of their time waiting for the program's threads and timers, so on two cores this takes about a
+# third of the time (41 minutes one at a time, 14 to 17 side by side, measured here).
 jobs=${TEST_JOBS:-3}
 if [ $# -gt 0 ] || { [ "$jobs" -gt 1 ] && ! unshare -n ip link set lo up 2>/dev/null; }; then jobs=1; fi
 displays=()
