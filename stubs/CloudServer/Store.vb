@@ -175,6 +175,15 @@ Partial Public Class Store
         Dim licencirano = Me.Licencirano(op, firma, ulaz) : If licencirano IsNot Nothing Then Return licencirano ' jobs opened only under a licence option (Licencirano.vb)
         Dim iqvia = Me.FZO(op, firma, ulaz) : If iqvia IsNot Nothing Then Return iqvia ' the IQVIA export's files (FZO.vb)
         Dim posta = Me.Posta(op, firma, ulaz) : If posta IsNot Nothing Then Return posta ' the reports' mail service (Posta.vb)
+        Dim noviBroj = Me.NoviBroj(op, firma, ulaz) : If noviBroj IsNot Nothing Then Return noviBroj ' new documents' next numbers (Brojevi.vb)
+        Dim sifrarnik = Me.Sifrarnici(op, firma, ulaz) : If sifrarnik IsNot Nothing Then Return sifrarnik ' the code lists' reads (Sifrarnici.vb)
+        Dim knjiga2 = Me.Knjiga2(op, firma, ulaz) : If knjiga2 IsNot Nothing Then Return knjiga2 ' more of the ledger's reports and actions (Knjiga2.vb)
+        Dim virman = Me.Virmani(op, firma, ulaz) : If virman IsNot Nothing Then Return virman ' the payment orders' prints and actions (Virmani.vb)
+        Dim faktura = Me.Fakture(op, firma, ulaz) : If faktura IsNot Nothing Then Return faktura ' the invoices' and orders' prints and actions (Fakture.vb)
+        Dim robno2 = Me.Robno2(op, firma, ulaz) : If robno2 IsNot Nothing Then Return robno2 ' the calculations', transfers' and prices' reports and actions (Robno2.vb)
+        Dim kasa = Me.Kasa(op, firma, ulaz) : If kasa IsNot Nothing Then Return kasa ' the tills', CRM's and tools' lists and actions (Kasa.vb)
+        Dim hotel2 = Me.Hotel2(op, firma, ulaz) : If hotel2 IsNot Nothing Then Return hotel2 ' the hotel's, real estate's and travel orders' prints and lists (Hotel2.vb)
+        Dim proizvodnja = Me.Proizvodnja(op, firma, ulaz) : If proizvodnja IsNot Nothing Then Return proizvodnja ' the production's and service's prints and actions (Proizvodnja.vb)
         ' The fixed assets' computed answers (journal jobs, inquiries, inventories) and the volunteers' items (Stalna.vb).
         Dim stalna = StalnaSredstva(op, firma, ulaz) : If stalna IsNot Nothing Then Return stalna
         ' The payroll's lines, worked out from the headers and the workers, and its statistics (Place.vb).
