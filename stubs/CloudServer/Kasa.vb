@@ -10,24 +10,33 @@
 '   to (CloudRM POS_Fakture_Otplatni_Uplata_Kredita_Print_GK).
 ' - CRM: a partner's and an article's journal (CloudAlati CRM_Partner_Journal, CloudArtikli CRM_Artikal_Journal) and the
 '   call centre's partner balance (CallCentar_PartnerSaldo).
-' - The loyalty club: a card group's discounts' print (CloudKlubPotrosaca DajGrupuKarticaReport) and a transfer of points
-'   between two cards (PrenesiBodove, kept as SnimiBodove keeps points, Kontrole.vb).
+' - The loyalty club: a card group as its save keeps it (CloudKlubPotrosaca DajGrupuKartica, BrisiGrupuKartica: family
+'   GrupeKartica), its discounts' print (DajGrupuKarticaReport) and a transfer of points between two cards (PrenesiBodove,
+'   kept as SnimiBodove keeps points, Kontrole.vb).
 ' - The document manager: a document moved or copied to another folder or name (CloudDocumentManager MoveDocument), an
 '   article's documents (CloudSifrarnici2 Artikli_Doc_PopulateDG), the sync of the index with the files (SyncDocuments:
 '   here one kept list, nothing to sync).
 ' - The fiscal devices' count per partner and status (CloudAlati Fiskalizacija_BrojUredjaja), the server's clock
-'   (CloudCommon GetSQLDate) and a to-do's delete (CloudCommon ToDo_Snimi with iNacin 3; the dashboard's list reads the
-'   to-dos, Store.vb's IstaPorodica).
+'   (CloudCommon GetSQLDate), a to-do's delete (CloudCommon ToDo_Snimi with iNacin 3) and the dashboard's to-dos (CloudDashboard
+'   Dashboard_ToDoList: the user's, as ToDo_List reads them).
+' A read whose own family is kept (a seed of its own) is answered from it, as any other read.
 Partial Public Class Store
 
     Private Shared ReadOnly KasaOperacije As String() = {"GetSQLDate", "SyncDocuments", "PrenesiBodove", "ToDo_Snimi", "POS_PregledSmjeneTouch", "POS_PrometSmjene_DOS",
         "POS_ReklamiraniPrekoBF", "UcitajPOSRacun", "RaspolozivostArtiklaZaPOS", "MaksimalniDugPartnera_Preostalo", "CallCentar_PartnerSaldo",
         "POS_Fakture_Otplatni_Uplata_Kredita_Print_GK", "CRM_Partner_Journal", "CRM_Artikal_Journal", "DajGrupuKarticaReport", "Fiskalizacija_BrojUredjaja",
-        "MoveDocument", "Artikli_Doc_PopulateDG"}
+        "MoveDocument", "Artikli_Doc_PopulateDG", "Dashboard_ToDoList", "DajGrupuKartica", "BrisiGrupuKartica"}
 
     ''' <summary>The answer of an operation of this part, or Nothing for any other operation.</summary>
     Private Function Kasa(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
         If Not KasaOperacije.Contains(op.Name) Then Return Nothing
+        ' A read whose own family is kept (a seed of its own) is answered from it as any other read (Store.vb).
+        Dim vlastita As String = Nothing
+        If Razlozi(op.Name, vlastita) = VrstaOperacije.Citanje Then
+            SyncLock _lock
+                If Kept(firma, vlastita, False) IsNot Nothing Then Return Nothing
+            End SyncLock
+        End If
         Dim v = Function(k As String) As Object
                     Dim x As Object = Nothing
                     ulaz.TryGetValue(k, x)
@@ -44,6 +53,23 @@ Partial Public Class Store
             Case "PrenesiBodove"
                 ' The transfer's two rows (less on one card, more on the other) are kept as any points are.
                 Return Kontrole(New Operacija With {.Contract = op.Contract, .Name = "SnimiBodove", .ReturnType = op.ReturnType, .Params = op.Params}, firma, ulaz)
+            Case "Dashboard_ToDoList", "DajGrupuKartica"
+                ' Read from the family their lists' saves keep: the user's to-dos (ToDo_Snimi, family ToDo) and a card
+                ' group with its types and discounts (SnimiGrupuKarticu, family GrupeKartica; its tables' rows of the group).
+                Dim porodica = If(op.Name = "DajGrupuKartica", "GrupeKartica", "ToDo")
+                Dim filter = If(op.Name = "DajGrupuKartica", New KeyValuePair(Of String, Object)("MKG_ID", v("grupaID")), New KeyValuePair(Of String, Object)("ZaKoga", v("ZaKoga")))
+                SyncLock _lock
+                    Return Procitano(op, ulaz, NapraviPogled(Kept(firma, porodica, False), porodica, New List(Of KeyValuePair(Of String, Object)) From {filter}, Nothing))
+                End SyncLock
+            Case "BrisiGrupuKartica"
+                SyncLock _lock
+                    For Each t As DataTable In Kept(firma, "GrupeKartica", True).Tables
+                        For Each r In t.Rows.Cast(Of DataRow)().Where(Function(x) Tekst(x, "MKG_ID") = Convert.ToString(v("GrupaID"))).ToList()
+                            t.Rows.Remove(r)
+                        Next
+                    Next
+                End SyncLock
+                Return New Dictionary(Of String, Object) From {{"", ""}}
             Case "ToDo_Snimi"
                 If CInt(v("iNacin")) <> 3 Then Return Nothing
                 ' A to-do's delete (iNacin 3) sends the rows to remove; other saves keep them (Store.vb).
@@ -240,9 +266,8 @@ Partial Public Class Store
                     Dim izvor = put("PointerFileNameFrom"), cilj = put("PointerFileNameTo")
                     Dim bajtovi As Byte() = Nothing
                     Dim red = dok.Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) Tekst(r, "Folder") & "/" & Tekst(r, "Naziv") & Tekst(r, "Ekstenzija") = izvor)
-                    If Not _dokumenti.TryGetValue(firma & "|" & izvor, bajtovi) OrElse red Is Nothing OrElse cilj.IndexOf("/"c) < 0 Then
-                        Return New Dictionary(Of String, Object) From {{"", False}, {"sMessage", izvor}}
-                    End If
+                    ' A document the stand-in does not keep is moved as any other action is answered (Store.vb).
+                    If Not _dokumenti.TryGetValue(firma & "|" & izvor, bajtovi) OrElse red Is Nothing OrElse cilj.IndexOf("/"c) < 0 Then Return Nothing
                     _dokumenti(firma & "|" & cilj) = bajtovi
                     Dim novi = red
                     If CBool(v("IsMove")) Then

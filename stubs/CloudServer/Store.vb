@@ -23,7 +23,7 @@ Partial Public Class Store
         {"Artikal", "Artikli"}, {"GridNormativiZag", "ZagNormativi"}, {"GridNormativiSta", "StaNormativi"}, {"Cijena", "SkladCijene_Stream"}, {"StalnaSredstva", "Stalna"},
         {"VrstaNaloga", "VrsteNaloga"}, {"Drzava", "Drzave"}, {"NacinPlacanja", "NaciniPlacanja"}, {"ArtikliGrupe", "GrupeArtikala"},
         {"Politike", "DownloadPolitike"}, {"Politike_New_DT", "DownloadPolitike"}, {"GrupuKarticu", "GrupeKartica"},
-        {"GrupuKartica", "GrupeKartica"}, {"BonitetniPeriod", "BonitetnePeriode"}, {"Dashboard_ToDoList", "ToDo"},
+        {"BonitetniPeriod", "BonitetnePeriode"},
         {"NormeMat", "NormeMaterijal"}, {"NormeMas", "NormeMasine"}, {"ShemuKnjizenja", "Sheme"}}
 
     ' company -> family -> kept data
