@@ -95,8 +95,12 @@ Partial Public Class Store
                                          ({"21", "22", "23"}.Contains(Tekst(z, "RMZ_VD")) OrElse (narudzbe AndAlso {"31", "32", "33"}.Contains(Tekst(z, "RMZ_VD")) AndAlso KasaIznos(z, "RMZ_OTAC_ID") = 0))).ToList()
             Dim artikal = Function(sifra As Object) Red(firma, "Artikli", "ART_SIFRA", sifra)
             Dim grupa = Function(sifra As Object) Red(firma, "GrupeArtikala", "AGP_ID", Tekst(artikal(sifra), "ART_GRUPA"))
-            Dim saldo = Function(partner As Object, od As Date, doDana As Date) Redovi(Kept(firma, "GKStavke", False)).Where(
-                            Function(r) Tekst(r, "GKM_PARTNER") = Convert.ToString(partner) AndAlso (IsDBNull(r("GKM_DATDOK")) OrElse (CDate(r("GKM_DATDOK")).Date >= od AndAlso CDate(r("GKM_DATDOK")).Date <= doDana))).
+            ' A partner's balance: debit less credit of its kept ledger lines on the partners' accounts (types 152-154, Knjiga.vb)
+            ' dated in the period.
+            Dim tipovi As New Dictionary(Of String, String)
+            Dim saldo = Function(partner As Object, od As Date, doDana As Date) Knjizenja(firma, tipovi).Where(
+                            Function(r) Tekst(r, "GKM_PARTNER") = Convert.ToString(partner) AndAlso {"152", "153", "154"}.Contains(If(tipovi.ContainsKey(Tekst(r, "GKM_KONTO")), tipovi(Tekst(r, "GKM_KONTO")), "")) AndAlso
+                                        (IsDBNull(r("GKM_DATDOK")) OrElse (CDate(r("GKM_DATDOK")).Date >= od AndAlso CDate(r("GKM_DATDOK")).Date <= doDana))).
                             Sum(Function(r) KasaIznos(r, "GKM_DUGUJE") - KasaIznos(r, "GKM_POTRAZUJE"))
             Select Case op.Name
                 Case "POS_PregledSmjeneTouch"
@@ -188,8 +192,8 @@ Partial Public Class Store
                         SelectMany(linije).Where(Function(s) Tekst(s, "RMS_SIFRA") = Convert.ToString(v("Artikal"))).Sum(Function(s) KasaIznos(s, "RMS_ULAZ") - KasaIznos(s, "RMS_IZLAZ"))
                     Return New Dictionary(Of String, Object) From {{"", stanje}}
                 Case "MaksimalniDugPartnera_Preostalo"
-                    ' The limit less the buyer's balance (debit less credit of its kept ledger lines) from the day the limit
-                    ' holds to the day sent; the limit's kind (TipDug) names no rule.
+                    ' The limit less the buyer's balance from the day the limit holds to the day sent; the limit's kind
+                    ' (TipDug) names no rule.
                     Dim od = If(v("vrijediOd") Is Nothing, Date.MinValue, CDate(v("vrijediOd")).Date)
                     Return New Dictionary(Of String, Object) From {{"", CDec(v("MaksimalniDug")) - saldo(v("ZaPartnera"), od, CDate(v("NaDan")).Date)}}
                 Case "CallCentar_PartnerSaldo"

@@ -1,0 +1,178 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports LineWin
+Imports Microsoft.Win32
+
+' The answers the stand-in cloud server works out for the tills, CRM and the loyalty club (stubs/CloudServer/Kasa.vb), as
+' the program's screens reach them: a till's receipt reclaimed by its fiscal number (the till's seed and NSC printer as
+' JobsPOS2Tests'), the call centre's balance of a partner with a posted invoice (JobsKnjizenjeTests' seed and invoice),
+' and points moved from one loyalty card to another (two members, whose save names no columns: the server's seed).
+Public Class JobsKasaOdgovoriTests
+    Implements IDisposable
+
+    Private server As CloudServer.Server
+
+    Public Sub New()
+        Prijavi()
+        Dim folder = JobsKnjizenjeTests.Podaci()
+        Dim ds As New DataSet("Kontakte")
+        Dim t = ds.Tables.Add("Kontakti")
+        For Each k In {"KontaktID", "BrojKartice", "GrupaKartice", "Ime", "Prezime", "Adresa", "GradID", "GRAD"}
+            t.Columns.Add(k)
+        Next
+        t.Rows.Add(1, "100001", 1, "Ana", "Anic", "Titova 1", 0, "")
+        t.Rows.Add(2, "100002", 1, "Marko", "Maric", "Titova 2", 0, "")
+        ds.WriteXml(Path.Combine(folder, "Kontakte.xml"), XmlWriteMode.IgnoreSchema)
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, folder, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        server.Stop()
+    End Sub
+
+    ''' <summary>Clicks a bar item with InputBox's answer typed into the modal window it opens (OK); any other modal is closed.</summary>
+    Private Shared Sub KlikniSaOdgovorom(ByVal dugme As Object, ByVal odgovor As String)
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim m = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal)
+                                   If m Is Nothing Then Return
+                                   Dim sve As Func(Of Control, IEnumerable(Of Control)) = Nothing
+                                   sve = Function(c) c.Controls.Cast(Of Control)().SelectMany(Function(d) {d}.Concat(sve(d)))
+                                   Dim tb = sve(m).OfType(Of TextBox)().FirstOrDefault()
+                                   Dim ok = sve(m).OfType(Of Button)().FirstOrDefault(Function(x) x.DialogResult = DialogResult.OK OrElse x.Text.Replace("&", "").ToUpper() = "OK")
+                                   If tb Is Nothing OrElse ok Is Nothing Then m.Close() : Return
+                                   tb.Text = odgovor
+                                   ok.PerformClick()
+                               End Sub
+            t.Start()
+            dugme.GetType().GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dugme, New Object() {Nothing})
+            t.Stop()
+        End Using
+    End Sub
+
+    ''' <summary>The rows of a grid's table as "a|b|..." of the columns named, sorted.</summary>
+    Private Shared Function Redovi(ByVal izvor As Object, ParamArray kolone As String()) As String()
+        Dim t = If(TypeOf izvor Is DataView, CType(izvor, DataView).ToTable(), CType(izvor, DataTable))
+        Return t.Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", kolone.Select(Function(k) If(TypeOf r(k) Is Decimal, CDec(r(k)).ToString("0.00", Globalization.CultureInfo.InvariantCulture), Convert.ToString(r(k)))))).OrderBy(Function(x) x).ToArray()
+    End Function
+
+    ' MP "POS kasa" with an NSC printer: milk and two breads are sold, the printer's receipt number 1 goes into the sale;
+    ' "reclaimed" (Reklamirani) with that number loads the receipt's two lines back with their quantities negated.
+    <Fact>
+    Public Sub TillReclaimsTheReceiptOfAFiscalNumber()
+        server.Stop()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, JobsPOSTests.Podaci(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+        Const kljuc As String = "Software\lorneTra\LineWin"
+        Dim staro = GL_PRO
+        GL_PRO = 1
+        Using rk = Registry.CurrentUser.CreateSubKey(kljuc)
+            rk.SetValue("ELPOSProdavnica", "2") : rk.SetValue("ELPOSKasa", "1")
+        End Using
+        Dim folder = Path.Combine(Path.GetTempPath(), "JobsKasaOdgovori_" & Guid.NewGuid().ToString("N")) & Path.DirectorySeparatorChar
+        Directory.CreateDirectory(folder)
+        Dim postavke = String.Format("{0}{1}\", gMyDocFolder, gFirmaGUID) & "FiskalnePostavke.xml"
+        Directory.CreateDirectory(Path.GetDirectoryName(postavke.Replace("\", Path.DirectorySeparatorChar)))
+        Try
+            Dim fisk As New DataTable("Fiskalni")
+            fisk.Columns.Add("driver", GetType(Short))
+            For Each k In {"model", "iosa", "outfolder", "infolder"}
+                fisk.Columns.Add(k, GetType(String))
+            Next
+            fisk.Rows.Add(CShort(FiskalniPrinter.NSC), "F", "", folder, folder)
+            fisk.WriteXml(postavke, XmlWriteMode.WriteSchema)
+            Assert.Equal(0, ZatvoriPoruke(Sub()
+                                              JobsPOSTests.Ucitaj()
+                                              ' The article groups of this server (the other tests' are those of JobsKnjizenjeTests' seed).
+                                              classArtikliKategorije.QueueGrupeArtikala(1)
+                                              InicijalizacijaPosKase()
+                                              InicijalizacijaFiskalnihUredjaja()
+                                          End Sub))
+            Using uredjaj As New CloudServer.FiskalniUredjaj(folder, folder), f As New MainForm
+                Dim kasa = Otvori(Of POSForm)(f, f.rpMP, f.btnMPPOS)
+                Dim h = kasa.Handle
+                Assert.Equal(0, ZatvoriPoruke(Sub() JobsPOSTests.Ucitana(kasa)))
+                GetType(Control).GetMethod("OnGotFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(kasa.txtSifra, New Object() {EventArgs.Empty})
+                For Each a In {Tuple.Create("A1", 1D), Tuple.Create("A2", 2D)}
+                    kasa.ceKolicina.EditValue = a.Item2
+                    JobsPOSTests.Unesi(kasa.txtSifra, a.Item1)
+                Next
+                Assert.Equal(0, ZatvoriPoruke(Sub() kasa.btnPrint.GetType().GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(kasa.btnPrint, New Object() {Nothing})))
+                Dim zag = JobsPOSTests.Polje(Of Integer)(kasa, "zagID")
+                Assert.True(SacekajDok(Function() New classRMZag(zag).P26_RMZ_BF = "1"))
+                Assert.Equal(0, CType(kasa.GCC.DataSource, DataTable).Rows.Count)
+
+                KlikniSaOdgovorom(kasa.btnReklamirani, "1")
+                Assert.Equal({"A1|Mlijeko|-1.00|-2.00", "A2|Hljeb|-2.00|-2.00"}, Redovi(kasa.GCC.DataSource, "RMS_SIFRA", "ART_NAZIV", "RMS_IZLAZ", "RMS_IZLAZMPV"))
+                ZatvoriPoruke(Sub() kasa.Close())
+            End Using
+        Finally
+            GL_PRO = staro
+            If File.Exists(postavke) Then File.Delete(postavke)
+            InicijalizacijaFiskalnihUredjaja()
+            Directory.Delete(folder, True)
+            Registry.CurrentUser.OpenSubKey(kljuc, True)?.DeleteValue("ELPOSProdavnica", False)
+            Registry.CurrentUser.OpenSubKey(kljuc, True)?.DeleteValue("ELPOSKasa", False)
+        End Try
+    End Sub
+
+    ' ALATI "Call Center": a call about K1, saved once its invoice (gross 40.95) is posted, shows K1's balance on its
+    ' buyer's account.
+    <Fact>
+    Public Sub CallCentreShowsTheBalanceOfThePartnersPostedInvoice()
+        JobsKnjizenjeTests.Sifre()
+        Dim staro = GL_PRO
+        GL_PRO = 1
+        Try
+            Using f As New MainForm
+                Dim h = f.Handle
+                JobsKnjizenjeTests.ProknjizenaVPFaktura(f)
+                Dim c = JobsAlatiTests.Pokreni(Of CallCentarForm)(f, f.rpALATI, f.ALL_CloudCallCentar)
+                c.txtPartner.Text = "K1" : c.txtVrsta.Text = "Opomena" : c.meOpis.Text = "Dug po fakturi"
+                Klik(c.btnSnimi)
+                Assert.Equal("Saldo: " & FMDec(40.95D, 2), c.lblSaldo.Text)
+                c.Close()
+            End Using
+        Finally
+            GL_PRO = staro
+        End Try
+    End Sub
+
+    ' ALATI loyalty cards (ALEvsazaCard -> MALPotrosackeKartice): 50 points written to card 100001 (MALUpisBodova), 20 of
+    ' them moved to card 100002 (Prenos bodova -> MALPrenosBodova); each card's overview lists its share of the move.
+    <Fact>
+    Public Sub LoyaltyPointsMoveFromOneCardToAnother()
+        JobsKnjizenjeTests.Sifre()
+        classKontakti.QueueKontakti()
+        Assert.True(SacekajDok(Function() classKontakti.cacheKontakti IsNot Nothing AndAlso classKontakti.cacheKontakti.Rows.Count = 2))
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim k = JobsAlatiTests.Pokreni(Of MALPotrosackeKartice)(f, f.rpALATI, f.ALEvsazaCard)
+            Klik(k.btnUpisBodova)
+            Dim u = JobsAlatiTests.Ucitaj(f.MdiChildren.OfType(Of MALUpisBodova)().Single())
+            JobsAlatiTests.Unesi(u.txtNaKarticu, "100001")
+            u.txtNapomena.Text = "Nagrada" : u.ceBodovi.EditValue = 50D
+            Assert.Single(JobsAlatiTests.TekstoviPoruka(Sub() Klik(u.btnUpis)))
+            Sacekaj(5)
+            u.Close()
+
+            Klik(k.btnPrenosBodova)
+            Dim p = JobsAlatiTests.Ucitaj(f.MdiChildren.OfType(Of MALPrenosBodova)().Single())
+            JobsAlatiTests.Unesi(p.txtSaKartice, "100001")
+            JobsAlatiTests.Unesi(p.txtNaKarticu, "100002")
+            p.seBodovi.EditValue = 20D : p.txtNapomena.Text = "Prenos"
+            Assert.Single(JobsAlatiTests.TekstoviPoruka(Sub() Klik(p.btnPrenesi)))
+            p.Close()
+
+            For Each kartica In {({"100001", "100001|1|-20.00|Prenos", "100001|1|50.00|Nagrada"}), ({"100002", "100002|2|20.00|Prenos"})}
+                k.txtSifra.Text = kartica(0)
+                Klik(k.btnOsvjezi)
+                Assert.Equal(kartica.Skip(1).ToArray(), Redovi(k.GControl.DataSource, "MAL_KARTICA", "MAL_POTROSACID", "MAL_BROJBODOVA", "MAL_NAPOMENA"))
+            Next
+            k.Close()
+        End Using
+    End Sub
+
+End Class
