@@ -1,10 +1,259 @@
-' Stand-in cloud server: the payment orders' prints and actions, the ledger's imports and exports.
-
+' Stand-in cloud server: the payment orders' prints and actions, the ledger's imports and postings, the code lists' imports,
+' worked out from what the program kept.
+' - The payment orders (CloudAlati; family Virmani, tblVirmani of the seed): the print of the ticked orders (Virmani_Print,
+'   ALVirmaniReport and its blank form: the kept orders of the ids sent comma-joined, in that order, each with its own
+'   columns but the list's tick and type, VI_SELECT, VI_TIPVIRMANA, VI_TIP); the orders made from a payroll
+'   (Virmani_KreiranjeIzPlata: for each line of the payroll header sent its worker's cash PLS_CASH to the worker's account
+'   P_BANKARACUN, and for each of its deductions the instalment PLO_IZNOSRATE to the creditor PLO_PARTNERID at the
+'   account PLO_BROJRACUNA with PLO_POZIVNABROJ, the deduction's PLO_OPIS as the purpose; type 1) and from the contracts
+'   for work (Virmani_KreiranjeIzUgovora, the ids sent encrypted: each contract's net UG_NETO to its contractor, bZbirno one
+'   order a contractor; type 2) - the two types the program's list keeps from users without the payroll right -, the
+'   previous ones of that type removed when asked; the contracts the dialog lists (SolreRel UgovoriOD_PopulateGridVirmana:
+'   PLZ_ID the contract's id, MJESEC its payment day, else its date); a subsidies' sheet (Virmani_Import_Subvencije: a row's
+'   Racun, VrstaPrihoda and Iznos an order, type 3 as the screen gives an order of no type). Each order is the company's
+'   (VI_UPLATIO its name, address and phone, VI_RAC1 its account RacunPlate, as GKKUFKIFForm makes one) with the place,
+'   day, tax period and reference sent, the recipient as "name,street,city" of the kept partner.
+' - The ledger (CloudGK, family GKStavke): the posting of orders (Knjizi: FIELD1 VN, FIELD2 number, FIELD3 date of each
+'   order sent, its kept lines' GKM_KNJIZENO set to bKnjizi); the import of an order's lines from a file
+'   (GKNalog_ImportXML, GKNalozi_ImportXLSX: each row's GKM_ columns a new line under the next id, with its year, balance
+'   and the account's, partner's and cost unit's names; saBrisanjem removes the kept lines of those orders first) and the
+'   check before it (GKNalog_ImportXML_ProvjeraPostojanja: how many lines the order VN, number and year keeps).
+' - The code lists (CloudSifrarnici, CloudSifrarnici2): a partner's new code (PromjenaSifre_Partneri, as Podforme3.vb gives
+'   an article one: merged into an existing code the old partner goes); the sheets' imports (Partneri_ImportExcel_Novi by
+'   P_SIFRA, ObrJed_ImportExcel_Novi by OJ_ID: Nacin 0 adds a row or replaces the values sent, another Nacin changes the
+'   values sent of the rows kept; ShemeKnjizenja_ImportExcel_Novi: each row a new scheme under the next SH_ID); the
+'   partners given a cost unit (ObrJed_DodijeliPartnere: P_OBRJED of the partners sent).
 Partial Public Class Store
+
+    ' The columns of a kept payment order that only its list uses: not printed.
+    Private Shared ReadOnly VirmanListaKolone As String() = {"VI_SELECT", "VI_TIPVIRMANA", "VI_TIP"}
 
     ''' <summary>The answer of an operation of this part, or Nothing for any other operation.</summary>
     Private Function Virmani(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        Dim gotovo = New Dictionary(Of String, Object) From {{"", ""}}
+        Select Case op.Contract & "." & op.Name
+            Case "ICloudAlati.Virmani_Print"
+                ' A seed of the print's own family (ScreensATests) is answered as any read.
+                If Kept(firma, "Virmani_Print", False) IsNot Nothing Then Return Nothing
+                Return Procitano(op, ulaz, IspisVirmana(firma, Convert.ToString(ulaz("xNiz"))))
+            Case "ICloudAlati.Virmani_KreiranjeIzPlata"
+                SyncLock _lock
+                    If CBool(ulaz("bSaBrisanjemPrethodnih")) Then BrisiVirmane(firma, 1)
+                    Dim place = PlaceTabele(firma)
+                    Dim svrha = "Plata " & CDate(ulaz("poreskiOdDatum")).ToString("MM/yyyy")
+                    For Each s In place.Tables("PlateStavke").Select("PLZ_ID = " & CInt(ulaz("zaZagID")), "PLS_ID")
+                        Dim radnik = PlataRadnik(firma, s("PLS_RADNIK"))
+                        NoviVirman(firma, ulaz, 1, radnik, Tekst(radnik, "P_BANKARACUN"), SSIznos(s, "PLS_CASH"), svrha, Convert.ToString(ulaz("PozivNaBroj")))
+                        For Each o In PlataDjeca(place.Tables("Obustave"), s("PLS_ID"))
+                            NoviVirman(firma, ulaz, 1, PlataRadnik(firma, o("PLO_PARTNERID")), Tekst(o, "PLO_BROJRACUNA"), SSIznos(o, "PLO_IZNOSRATE"),
+                                       (Tekst(o, "PLO_OPIS") & " " & Tekst(radnik, "P_NAZIV")).Trim(), Tekst(o, "PLO_POZIVNABROJ"))
+                        Next
+                    Next
+                End SyncLock
+                Return New Dictionary(Of String, Object) From {{"", True}, {"sMessage", ""}}
+            Case "ICloudAlati.Virmani_KreiranjeIzUgovora"
+                Dim ids = Desifrirano(ulaz("xNizUgovora")).Split(","c).Select(Function(s) s.Trim()).ToList()
+                SyncLock _lock
+                    If CBool(ulaz("bBrisiPrethodne")) Then BrisiVirmane(firma, 2)
+                    Dim ugovori = SSRedovi(firma, "UgovoriOD").Where(Function(u) ids.Contains(Convert.ToString(u("UG_ID")))).OrderBy(Function(u) CInt(u("UG_ID")))
+                    For Each g In ugovori.GroupBy(Function(u) If(CBool(ulaz("bZbirno")), Tekst(u, "UG_PARTNER"), Convert.ToString(u("UG_ID"))))
+                        Dim p = PlataRadnik(firma, g.First()("UG_PARTNER"))
+                        NoviVirman(firma, ulaz, 2, p, Tekst(p, "P_BANKARACUN"), g.Sum(Function(u) SSIznos(u, "UG_NETO")),
+                                   "Ugovor " & String.Join(", ", g.Select(Function(u) Tekst(u, "UG_BROJ"))), Convert.ToString(ulaz("PozivNaBroj")))
+                    Next
+                End SyncLock
+                Return New Dictionary(Of String, Object) From {{"", True}, {"sMessage", ""}}
+            Case "ISolreRel.UgovoriOD_PopulateGridVirmana"
+                Dim t As New DataTable("UgovoriOD")
+                t.Columns.Add("PLZ_ID", GetType(Integer)) : t.Columns.Add("MJESEC", GetType(Date))
+                For Each u In SSRedovi(firma, "UgovoriOD").OrderBy(Function(x) CInt(x("UG_ID")))
+                    t.Rows.Add(u("UG_ID"), If(IsDBNull(u("UG_DATUMISPLATE")), u("UG_DATUM"), u("UG_DATUMISPLATE")))
+                Next
+                Dim ds As New DataSet("UgovoriOD")
+                ds.Tables.Add(t)
+                Return New Dictionary(Of String, Object) From {{"", ds}}
+            Case "ICloudAlati.Virmani_Import_Subvencije"
+                SyncLock _lock
+                    For Each r As DataRow In CType(ulaz("DS"), DataSet).Tables(0).Rows
+                        Dim n = NoviVirman(firma, ulaz, 3, Nothing, Convert.ToString(r("Racun")), CDec(VrijednostKolone(r("Iznos"), GetType(Decimal), 0D)), "", "")
+                        n("VI_VRSTAP") = Convert.ToString(r("VrstaPrihoda"))
+                    Next
+                End SyncLock
+                Return gotovo
+            Case "ICloudGK.Knjizi"
+                SyncLock _lock
+                    Dim gk = Kept(firma, "GKStavke", True).Tables(0)
+                    For Each n As DataRow In CType(ulaz("DS"), DataSet).Tables(0).Rows
+                        For Each r In StavkeNalogaGK(gk, Convert.ToString(n("FIELD1")), Convert.ToString(n("FIELD2")), CDate(n("FIELD3")), True)
+                            r("GKM_KNJIZENO") = CBool(ulaz("bKnjizi"))
+                        Next
+                    Next
+                End SyncLock
+                Return New Dictionary(Of String, Object) From {{"", ulaz("DS")}, {"sMessage", ""}}
+            Case "ICloudGK.GKNalog_ImportXML_ProvjeraPostojanja"
+                SyncLock _lock
+                    Dim broj = StavkeNalogaGK(Kept(firma, "GKStavke", True).Tables(0), Convert.ToString(ulaz("VN")), Convert.ToString(ulaz("Nalog")), CDate(ulaz("DatNalog")), False).Count
+                    Return New Dictionary(Of String, Object) From {{"", CShort(Math.Min(broj, Short.MaxValue))}}
+                End SyncLock
+            Case "ICloudGK.GKNalog_ImportXML", "ICloudGK.GKNalozi_ImportXLSX"
+                UvozStavkiGK(firma, CType(ulaz("DS"), DataSet).Tables(0), ulaz.ContainsKey("saBrisanjem") AndAlso CBool(ulaz("saBrisanjem")))
+                Return gotovo
+            Case "ICloudSifrarnici.PromjenaSifre_Partneri"
+                SyncLock _lock
+                    Dim t = Kept(firma, "Partneri", True).Tables(0)
+                    Dim stari = t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("P_SIFRA")) = Convert.ToString(ulaz("StaraSifra")))
+                    If stari Is Nothing Then Return New Dictionary(Of String, Object) From {{"", -1}, {"sMessage", "Nema partnera " & Convert.ToString(ulaz("StaraSifra"))}}
+                    If CShort(ulaz("UpdatePostojeceg")) = 0 Then stari("P_SIFRA") = Convert.ToString(ulaz("NovaSifra")) Else t.Rows.Remove(stari)
+                End SyncLock
+                Return New Dictionary(Of String, Object) From {{"", 0}, {"sMessage", ""}}
+            Case "ICloudSifrarnici2.Partneri_ImportExcel_Novi", "ICloudSifrarnici2.ObrJed_ImportExcel_Novi", "ICloudSifrarnici2.ShemeKnjizenja_ImportExcel_Novi"
+                Dim sifrarnik = {({"Partneri", "P_SIFRA"}), ({"ObrJed", "OJ_ID"}), ({"Sheme", Nothing})}(Array.IndexOf({"Partneri", "ObrJed", "ShemeKnjizenja"}, op.Name.Substring(0, op.Name.IndexOf("_"c))))
+                UvozSifrarnika(firma, sifrarnik(0), sifrarnik(1), CType(ulaz("DS"), DataSet).Tables(0), CInt(ulaz("Nacin")) <> 0)
+                Return gotovo
+            Case "ICloudSifrarnici.ObrJed_DodijeliPartnere"
+                Dim sifre = CType(ulaz("DSPart"), DataSet).Tables(0).Rows.Cast(Of DataRow)().Select(Function(r) Convert.ToString(r("P_SIFRA"))).ToList()
+                SyncLock _lock
+                    Dim t = Kept(firma, "Partneri", True).Tables(0)
+                    If Not t.Columns.Contains("P_OBRJED") Then t.Columns.Add("P_OBRJED")
+                    For Each p In t.Rows.Cast(Of DataRow)().Where(Function(x) sifre.Contains(Convert.ToString(x("P_SIFRA"))))
+                        p("P_OBRJED") = Convert.ToString(ulaz("ObrJed"))
+                    Next
+                End SyncLock
+                Return gotovo
+        End Select
         Return Nothing
     End Function
+
+    ''' <summary>The print data of the kept payment orders of the ids sent comma-joined, in that order (table Virmani).</summary>
+    Private Function IspisVirmana(firma As String, niz As String) As DataSet
+        Dim ispis As New DataSet("Virmani")
+        SyncLock _lock
+            Dim t = Kept(firma, "Virmani", True).Tables(0)
+            Dim v = t.Clone()
+            v.TableName = "Virmani"
+            For Each id In niz.Split(","c).Select(Function(s) s.Trim())
+                Dim r = t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("VI_VIRMANID")) = id)
+                If r IsNot Nothing Then v.ImportRow(r)
+            Next
+            For Each k In VirmanListaKolone.Where(Function(x) v.Columns.Contains(x))
+                v.Columns.Remove(k)
+            Next
+            ispis.Tables.Add(v)
+        End SyncLock
+        Return ispis
+    End Function
+
+    ''' <summary>Removes the kept payment orders of a type (the previous ones a creation replaces).</summary>
+    Private Sub BrisiVirmane(firma As String, tip As Integer)
+        Dim t = Kept(firma, "Virmani", True).Tables(0)
+        For Each r In t.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("VI_TIPVIRMANA")) = CStr(tip)).ToList()
+            t.Rows.Remove(r)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' A new kept payment order of the company (payer's name, address and phone, its account RacunPlate) to the partner
+    ''' (recipient "name,street,city"; Nothing: none named) at the account, of the amount, with the place (sMjesto), day
+    ''' (Datum) and tax period (poreskiOdDatum, poreskiDoDatum) the creation sent; its row.
+    ''' </summary>
+    Private Function NoviVirman(firma As String, ulaz As Dictionary(Of String, Object), tip As Integer, partner As DataRow, racun As String, iznos As Decimal, svrha As String, pnb As String) As DataRow
+        Dim t = Kept(firma, "Virmani", True).Tables(0)
+        Dim f = Red(firma, "MojaFirma", Nothing, Nothing)
+        Dim vrijednost = Function(k As String) If(ulaz.ContainsKey(k) AndAlso ulaz(k) IsNot Nothing AndAlso Not Date.MinValue.Equals(ulaz(k)), ulaz(k), DBNull.Value)
+        Dim r = t.NewRow()
+        r("VI_VIRMANID") = NajveciId(t.DataSet) + 1
+        r("VI_UPLATIO") = String.Join(",", {"FirmaIme", "Adresa", "Tel"}.Select(Function(k) Tekst(f, k)).Where(Function(x) x <> ""))
+        Dim grad = If(Tekst(partner, "G_GRADIME") <> "", Tekst(partner, "G_GRADIME"), Tekst(Red(firma, "Gradovi", "GRAD_ID", Tekst(partner, "P_GRADID")), "G_GRADIME"))
+        r("VI_PRIM") = If(partner Is Nothing, "", String.Join(",", {Tekst(partner, "P_NAZIV"), Tekst(partner, "P_ULICA"), grad}.Where(Function(x) x <> "")))
+        r("VI_SVRHA") = svrha : r("VI_MJESTO") = vrijednost("sMjesto") : r("VI_DATUM") = vrijednost("Datum")
+        r("VI_RAC1") = Tekst(f, "RacunPlate") : r("VI_RAC2") = racun : r("VI_KM") = iznos
+        r("VI_OD") = vrijednost("poreskiOdDatum") : r("VI_DO") = vrijednost("poreskiDoDatum") : r("VI_PNB") = pnb
+        For Each k In {"VI_HITNO", "VI_BPO", "VI_VRSTAU", "VI_VRSTAP", "VI_OPCINA", "VI_BUORG", "VI_TIP"}
+            r(k) = ""
+        Next
+        r("VI_SELECT") = True : r("VI_TIPVIRMANA") = tip
+        t.Rows.Add(r)
+        Return r
+    End Function
+
+    ''' <summary>A value of a sheet or file as a kept column's type (text as the current culture reads it); an empty or unreadable one is prazno.</summary>
+    Private Shared Function VrijednostKolone(v As Object, tip As Type, prazno As Object) As Object
+        If v Is Nothing OrElse IsDBNull(v) OrElse (TypeOf v Is String AndAlso CStr(v).Trim() = "" AndAlso tip IsNot GetType(String)) Then Return prazno
+        If tip Is GetType(Boolean) AndAlso Not TypeOf v Is Boolean Then Return Convert.ToString(v).Trim() = "1" OrElse String.Equals(Convert.ToString(v).Trim(), "true", StringComparison.OrdinalIgnoreCase)
+        Try
+            Return Convert.ChangeType(v, tip, Globalization.CultureInfo.CurrentCulture)
+        Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
+            Return prazno
+        End Try
+    End Function
+
+    ''' <summary>The kept ledger lines of an order: its VN and number, of the day's year (naDan False) or of that day.</summary>
+    Private Shared Function StavkeNalogaGK(gk As DataTable, vn As String, nalog As String, datum As Date, naDan As Boolean) As List(Of DataRow)
+        Return gk.Rows.Cast(Of DataRow)().Where(Function(r) Convert.ToString(r("GKM_VN")) = vn AndAlso Convert.ToString(r("GKM_NALOG")) = nalog AndAlso Not IsDBNull(r("GKM_DATNALOG")) AndAlso
+                                                   If(naDan, CDate(r("GKM_DATNALOG")).Date = datum.Date, CDate(r("GKM_DATNALOG")).Year = datum.Year)).ToList()
+    End Function
+
+    ''' <summary>
+    ''' Each row of an order's file a new kept ledger line (family GKStavke) under the next id: its GKM_ columns, the year,
+    ''' the balance, unposted, with the account's name and type, the partner's and the cost unit's names; saBrisanjem first
+    ''' removes the kept lines of the orders the rows name.
+    ''' </summary>
+    Private Sub UvozStavkiGK(firma As String, uvoz As DataTable, saBrisanjem As Boolean)
+        SyncLock _lock
+            Dim gk = Kept(firma, "GKStavke", True).Tables(0)
+            Dim redovi = uvoz.Rows.Cast(Of DataRow)().Where(Function(r) r.RowState <> DataRowState.Deleted).ToList()
+            If saBrisanjem Then
+                For Each n In redovi.Select(Function(r) Tuple.Create(Convert.ToString(r("GKM_VN")), Convert.ToString(r("GKM_NALOG")), CDate(VrijednostKolone(r("GKM_DATNALOG"), GetType(Date), Date.MinValue)))).Distinct().ToList()
+                    For Each r In StavkeNalogaGK(gk, n.Item1, n.Item2, n.Item3, False)
+                        gk.Rows.Remove(r)
+                    Next
+                Next
+            End If
+            Dim sljedeci = NajveciId(gk.DataSet)
+            For Each r In redovi
+                Dim n = gk.NewRow()
+                For Each c As DataColumn In uvoz.Columns
+                    If c.ColumnName <> "GKM_ID" AndAlso gk.Columns.Contains(c.ColumnName) Then n(c.ColumnName) = VrijednostKolone(r(c), gk.Columns(c.ColumnName).DataType, DBNull.Value)
+                Next
+                sljedeci += 1
+                n("GKM_ID") = sljedeci
+                If Not IsDBNull(n("GKM_DATNALOG")) Then n("GKM_GODINA") = CShort(CDate(n("GKM_DATNALOG")).Year)
+                For Each k In {"GKM_DUGUJE", "GKM_POTRAZUJE", "GKM_PDVOSNOVICAULAZ", "GKM_PDVOSNOVICAIZLAZ", "GKM_PDVIZNOS"}.Where(Function(x) IsDBNull(n(x)))
+                    n(k) = 0D
+                Next
+                n("GKM_SALDO") = CDec(n("GKM_DUGUJE")) - CDec(n("GKM_POTRAZUJE"))
+                n("GKM_KNJIZENO") = False : n("GKM_DATUM_VRIJEME") = Date.Now
+                Dim konto = Red(firma, "Konta", "K_KONTO", n("GKM_KONTO"))
+                n("K_OPISKONTA") = Tekst(konto, "K_OPISKONTA") : n("K_TIPKONTA") = Tekst(konto, "K_TIPKONTA")
+                n("PARTNER") = Tekst(Red(firma, "Partneri", "P_SIFRA", n("GKM_PARTNER")), "P_NAZIV")
+                n("ObrJedNaziv") = Tekst(Red(firma, "ObrJed", "OJ_ID", n("GKM_OBRJED")), "OJ_NAZIV")
+                gk.Rows.Add(n)
+            Next
+        End SyncLock
+    End Sub
+
+    ''' <summary>
+    ''' A sheet's rows kept in a code list (its family's first table, a column for each the sheet has): by the key column, a
+    ''' row kept of that key takes the values sent, another is added unless samoPostojeci; without a key each row is added
+    ''' under the next id.
+    ''' </summary>
+    Private Sub UvozSifrarnika(firma As String, porodica As String, kljuc As String, uvoz As DataTable, samoPostojeci As Boolean)
+        SyncLock _lock
+            Dim t = Kept(firma, porodica, True).Tables(0)
+            For Each c As DataColumn In uvoz.Columns.Cast(Of DataColumn)().Where(Function(x) Not t.Columns.Contains(x.ColumnName))
+                t.Columns.Add(c.ColumnName, c.DataType)
+            Next
+            For Each r In uvoz.Rows.Cast(Of DataRow)().Where(Function(x) x.RowState <> DataRowState.Deleted)
+                Dim postojeci = If(kljuc Is Nothing, Nothing, t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x(kljuc)).Trim() = Convert.ToString(r(kljuc)).Trim()))
+                If postojeci Is Nothing AndAlso samoPostojeci Then Continue For
+                Dim n = If(postojeci, t.NewRow())
+                For Each c As DataColumn In uvoz.Columns
+                    n(c.ColumnName) = VrijednostKolone(r(c), t.Columns(c.ColumnName).DataType, DBNull.Value)
+                Next
+                If kljuc Is Nothing Then n(0) = NajveciId(t.DataSet) + 1
+                If postojeci Is Nothing Then t.Rows.Add(n)
+            Next
+        End SyncLock
+    End Sub
 
 End Class
