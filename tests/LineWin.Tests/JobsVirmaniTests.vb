@@ -73,4 +73,53 @@ Public Class JobsVirmaniTests
         End Using
     End Sub
 
+    ''' <summary>A kept partner's bank account, saved again through the partner list's own service-client save.</summary>
+    Private Shared Sub DajRacun(ByVal sifra As String, ByVal racun As String)
+        classPartneri.QueuePartneri(1)
+        Dim p = classPartneri.cachePartneri.Rows.Find(sifra)
+        p("P_BANKARACUN") = racun
+        Dim cp As New classPartneri()
+        cp.SnimiAsync(False, p)
+        Assert.True(SacekajDok(Function()
+                                   classPartneri.QueuePartneri(1)
+                                   Return Convert.ToString(classPartneri.cachePartneri.Rows.Find(sifra)("P_BANKARACUN")) = racun
+                               End Function))
+    End Sub
+
+    ' Issue 44: the orders made from a payroll (AL page, the orders' option "from the payroll"): the March payroll of two
+    ' workers (as JobsPlate2Tests makes it: R1 cash 621, R2 465.75) gives each worker's cash to his account.
+    <Fact>
+    Public Sub OrdersFromAPayrollPayEachWorkersCashToHisAccount()
+        Using f As New MainForm
+            GetType(JobsPlate2Tests).GetMethod("RadniciIOsnovica", BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, {f})
+            DajRacun("R1", "1610000000000101") : DajRacun("R2", "1540000000000202")
+            Dim o = JobsFUPlaTests.Pokreni(Of ObracunPlataForm)(f, f.rpPLACE, f.btnPlateObracun)
+            Klik(o.btnNovoZaglavlje)
+            o.txtPLZ_GODINA.Text = "2026"
+            o.lookupPLZ_MJESEC.EditValue = 803S
+            o.cePLZ_OSNOV.EditValue = 500D
+            o.cboVrstaIsplate.SelectedIndex = 0
+            Klik(o.btnSnimiZaglavlje)
+            o.LookUpOsnovice.EditValue = CType(o.LookUpOsnovice.Properties.DataSource, DataTable).Rows(0)("VM")
+            o.ceIznosOsnovice.EditValue = 184D
+            Klik(o.btnSnimiOsnovice)
+            o.Close()
+            Dim v = JobsFUPlaTests.Pokreni(Of VirmaniForm)(f, f.rpALATI, f.ALVirmani)
+            v.comboOpcije.SelectedIndex = 3
+            Dim ucitaj = Sub(x As Form) GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(x, New Object() {EventArgs.Empty})
+            Dim d = f.MdiChildren.OfType(Of VirmaniPlateForm)().Single()
+            ucitaj(d)
+            Assert.Equal(New Date(2026, 3, 31), CDate(d.deDoDatuma.EditValue))
+            d.txtPozivNaBroj.Text = "0326"
+            Klik(d.btnKreiraj)
+            Dim novi = f.MdiChildren.OfType(Of VirmaniForm)().Single(Function(x) Not x.IsDisposed)
+            ucitaj(novi)
+            Assert.True(SacekajDok(Function() novi.GView.RowCount = 2))
+            Assert.Equal({"Ana Anic|1540000000000202|465.75|0326", "Marko Markovic|1610000000000101|621.00|0326"},
+                         Redovi(novi).Select(Function(r) String.Join("|", Convert.ToString(r("VI_PRIM")), r("VI_RAC2"), CDec(r("VI_KM")).ToString("0.00", Globalization.CultureInfo.InvariantCulture), r("VI_PNB"))).OrderBy(Function(x) x))
+            Assert.All(Redovi(novi), Sub(r) Assert.Equal("Plata 03/2026", Convert.ToString(r("VI_SVRHA"))))
+            Klik(novi.btnIzlaz)
+        End Using
+    End Sub
+
 End Class
