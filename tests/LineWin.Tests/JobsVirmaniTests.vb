@@ -122,4 +122,61 @@ Public Class JobsVirmaniTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Runs the call; the file dialog it opens gets the file's path and its Open button as a person picks the file, each other
+    ''' modal window (a message, a question) is closed; gives how many were closed (as JobsAlatiTests.IzaberiDatoteku).
+    ''' </summary>
+    Private Shared Function IzaberiDatoteku(ByVal dijalog As FileDialog, ByVal putanja As String, ByVal poziv As Action) As Integer
+        Dim zatvoreno = 0
+        Dim polje = Function(ime As String) CType(GetType(FileDialog).GetField(ime, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dijalog), Control)
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim m = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal)
+                                   If m Is Nothing Then Exit Sub
+                                   If polje("fileNameComboBox") IsNot Nothing AndAlso polje("fileNameComboBox").FindForm() Is m Then
+                                       polje("fileNameComboBox").Text = putanja
+                                       CType(polje("openSaveButton"), Button).PerformClick()
+                                   Else
+                                       m.Close() : zatvoreno += 1
+                                   End If
+                               End Sub
+            t.Start()
+            poziv()
+            t.Stop()
+        End Using
+        Return zatvoreno
+    End Function
+
+    ' Issue 44: an order's two lines imported from a CSV file (the journal's option Import CSV) are listed; the same order
+    ' imported again is first asked about, since the check finds it kept (the question closed: nothing added); posted, its
+    ' lines show as posted.
+    <Fact>
+    Public Sub OrderImportedFromAFileIsAskedAboutOnceKeptAndIsPosted()
+        JobsGKTests.SifreZaNalog()
+        Dim mapa = IO.Path.Combine(IO.Path.GetTempPath(), "JobsVirmaniNalog_" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(mapa)
+        Dim dan = New Date(Today.Year, 3, 15).ToShortDateString()
+        IO.File.WriteAllText(IO.Path.Combine(mapa, "nalog.csv"), String.Join(vbCrLf, {"2020;;10;7;{0};IZV-7;{0};100;0;Izvod 7;{0};", "4320;;10;7;{0};IZV-7;{0};0;100;Izvod 7;{0};"}.Select(Function(l) String.Format(l, dan))))
+        Dim pro = GL_PRO
+        GL_PRO = 1
+        Try
+            Using f As New MainForm
+                Dim d = JobsFUPlaTests.Pokreni(Of GKDnevniForm)(f, f.rpGK, f.GKUnosPodataka)
+                Assert.Equal(0, IzaberiDatoteku(d.OpenFD, IO.Path.Combine(mapa, "nalog.csv"), Sub() d.comboOpcije.SelectedIndex = 0))
+                Assert.True(SacekajDok(Function() d.GViewTree.RowCount = 1 AndAlso d.GView.RowCount = 2))
+                Assert.Equal(1, IzaberiDatoteku(d.OpenFD, IO.Path.Combine(mapa, "OBRADJENO", "nalog.csv"), Sub() d.comboOpcije.SelectedIndex = 0))
+                Sacekaj(5)
+                Assert.True(SacekajDok(Function() d.GView.RowCount = 2))
+                Assert.Equal({100D, 100D}, {d.colGKM_DUGUJE, d.colGKM_POTRAZUJE}.Select(Function(c) Enumerable.Range(0, 2).Sum(Function(i) CDec(d.GView.GetRowCellValue(i, c)))))
+                Assert.False(True.Equals(d.GView.GetRowCellValue(0, d.colKnjizeno)))
+                Klik(d.btnKnjizi)
+                Assert.True(SacekajDok(Function() d.GView.RowCount = 2 AndAlso Enumerable.Range(0, 2).All(Function(i) True.Equals(d.GView.GetRowCellValue(i, d.colKnjizeno)))))
+                d.Close()
+            End Using
+        Finally
+            GL_PRO = pro
+            IO.Directory.Delete(mapa, True)
+        End Try
+    End Sub
+
 End Class
