@@ -20,8 +20,8 @@
 '   check before it (GKNalog_ImportXML_ProvjeraPostojanja: how many lines the order VN, number and year keeps).
 ' - The code lists (CloudSifrarnici, CloudSifrarnici2): a partner's new code (PromjenaSifre_Partneri, as Podforme3.vb gives
 '   an article one: merged into an existing code the old partner goes); the sheets' imports (Partneri_ImportExcel_Novi by
-'   P_SIFRA, ObrJed_ImportExcel_Novi by OJ_ID: Nacin 0 adds a row or replaces the values sent, another Nacin changes the
-'   values sent of the rows kept; ShemeKnjizenja_ImportExcel_Novi: each row a new scheme under the next SH_ID); the
+'   P_SIFRA, ObrJed_ImportExcel_Novi by OJ_ID: Nacin 0 adds the rows of new codes, 1 gives the rows kept the values sent,
+'   as the import dialog names its choices; ShemeKnjizenja_ImportExcel_Novi: each row a new scheme under the next SH_ID); the
 '   partners given a cost unit (ObrJed_DodijeliPartnere: P_OBRJED of the partners sent).
 Partial Public Class Store
 
@@ -98,6 +98,8 @@ Partial Public Class Store
             Case "ICloudGK.GKNalog_ImportXML", "ICloudGK.GKNalozi_ImportXLSX"
                 UvozStavkiGK(firma, CType(ulaz("DS"), DataSet).Tables(0), ulaz.ContainsKey("saBrisanjem") AndAlso CBool(ulaz("saBrisanjem")))
                 Return gotovo
+            Case "ICloudRM.FakturaZbirna_Knjizi"
+                Return New Dictionary(Of String, Object) From {{"", KnjiziZbirnuFakturu(firma, ulaz)}}
             Case "ICloudSifrarnici.PromjenaSifre_Partneri"
                 SyncLock _lock
                     Dim t = Kept(firma, "Partneri", True).Tables(0)
@@ -233,9 +235,10 @@ Partial Public Class Store
     End Sub
 
     ''' <summary>
-    ''' A sheet's rows kept in a code list (its family's first table, a column for each the sheet has): by the key column, a
-    ''' row kept of that key takes the values sent, another is added unless samoPostojeci; without a key each row is added
-    ''' under the next id.
+    ''' A sheet's rows kept in a code list (its family's first table, a column for each the sheet has): by the key column,
+    ''' the rows of a new key are added ("Append/Dodaj nove", the import dialog's Nacin 0), or with samoPostojeci the rows
+    ''' kept of that key take the values sent ("Update/Ažuriraj postojeće", 1); without a key each row is added under the
+    ''' next id.
     ''' </summary>
     Private Sub UvozSifrarnika(firma As String, porodica As String, kljuc As String, uvoz As DataTable, samoPostojeci As Boolean)
         SyncLock _lock
@@ -245,7 +248,7 @@ Partial Public Class Store
             Next
             For Each r In uvoz.Rows.Cast(Of DataRow)().Where(Function(x) x.RowState <> DataRowState.Deleted)
                 Dim postojeci = If(kljuc Is Nothing, Nothing, t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x(kljuc)).Trim() = Convert.ToString(r(kljuc)).Trim()))
-                If postojeci Is Nothing AndAlso samoPostojeci Then Continue For
+                If kljuc IsNot Nothing AndAlso (postojeci Is Nothing) = samoPostojeci Then Continue For
                 Dim n = If(postojeci, t.NewRow())
                 For Each c As DataColumn In uvoz.Columns
                     n(c.ColumnName) = VrijednostKolone(r(c), t.Columns(c.ColumnName).DataType, DBNull.Value)
@@ -255,5 +258,63 @@ Partial Public Class Store
             Next
         End SyncLock
     End Sub
+
+
+    ''' <summary>
+    ''' The collective invoice's posting (FakturaZbirna_Knjizi): the lines of the buyer's invoices (kinds 21-23) of the chosen
+    ''' warehouses dated in the period (of the chosen groups; none when the buyer's type is not among the quoted types sent)
+    ''' as one document Dok of the order VN, number and day sent: the buyer's account (KontoKupca, else the company's
+    ''' KontoKupacBHPravno) debited with the gross, carrying the VAT book KIFKupca, base and tax, due on DPO; credited the
+    ''' transit account when one is sent (KontoKupcaPrelazni) with the gross, else each article's income account with its
+    ''' lines' net and the output VAT account with the tax (as Knjizenje.vb posts an invoice); the invoices marked posted.
+    ''' UpdateFakturePrelazni is not read (its rule is named nowhere). The answer: "" done, else why not.
+    ''' </summary>
+    Private Function KnjiziZbirnuFakturu(firma As String, ulaz As Dictionary(Of String, Object)) As String
+        Dim poslano = Function(k As String) Convert.ToString(ulaz(k)).Trim()
+        Dim lista = Function(k As String) poslano(k).Split(","c).Select(Function(x) x.Trim().Trim("'"c)).Where(Function(x) x <> "").ToList()
+        Dim sklad = lista("NizSkladista"), grupe = lista("NizGrupa"), tipovi = lista("xNizTipovaPrimalaca")
+        Dim od = CDate(ulaz("OdDat")).Date, doDat = CDate(ulaz("DoDat")).Date, datNalog = CDate(ulaz("DatNalog")).Date
+        SyncLock _lock
+            If tipovi.Count > 0 AndAlso Not tipovi.Contains(Tekst(Red(firma, "Partneri", "P_SIFRA", poslano("Partner")), "P_TIPPARTNERA")) Then Return "Nema faktura"
+            Dim robno = Kept(firma, "Robno", True)
+            Dim zag = RobnaTabela(robno, "tblRMZag").Rows.Cast(Of DataRow)().Where(Function(z) {"21", "22", "23"}.Contains(Tekst(z, "RMZ_VD")) AndAlso Tekst(z, "RMZ_PARTNER") = poslano("Partner") AndAlso
+                                                                                  sklad.Contains(Tekst(z, "RMZ_SKLADISTE")) AndAlso Not IsDBNull(z("RMZ_DATDOK")) AndAlso CDate(z("RMZ_DATDOK")).Date >= od AndAlso CDate(z("RMZ_DATDOK")).Date <= doDat).ToList()
+            Dim ids = zag.Select(Function(z) Tekst(z, "RMZ_ID")).ToList()
+            Dim grupa = Function(s As DataRow) Tekst(Red(firma, "Artikli", "ART_SIFRA", s("RMS_SIFRA")), "ART_GRUPA")
+            Dim linije = RobnaTabela(robno, "tblRMSta").Rows.Cast(Of DataRow)().Where(Function(s) ids.Contains(Tekst(s, "RMZ_ID")) AndAlso (grupe.Count = 0 OrElse grupe.Contains(grupa(s)))).ToList()
+            If linije.Count = 0 Then Return "Nema faktura"
+            Dim neto = linije.Sum(Function(s) SSIznos(s, "RMS_IZLAZVPV")), porez = linije.Sum(Function(s) SSIznos(s, "RMS_IZLAZPOREZV"))
+            Dim firmaRed = Red(firma, "MojaFirma", Nothing, Nothing)
+            Dim gk = Kept(firma, "GKStavke", True).Tables(0)
+            Dim dodaj = Function(konto As String, duguje As Decimal, potrazuje As Decimal) As DataRow
+                            Dim n = gk.NewRow()
+                            n("GKM_ID") = NajveciId(gk.DataSet) + 1 : n("GKM_VN") = poslano("VN") : n("GKM_NALOG") = poslano("Nalog") : n("GKM_DATNALOG") = datNalog : n("GKM_GODINA") = CShort(datNalog.Year)
+                            n("GKM_KONTO") = konto : n("GKM_PROTUKONTO") = "" : n("GKM_OBRJED") = poslano("ObrJed") : n("GKM_PARTNER") = poslano("Partner") : n("GKM_GRADID") = 0
+                            n("GKM_OPIS") = poslano("Dok") : n("GKM_DOK") = poslano("Dok") : n("GKM_DATDOK") = datNalog : n("GKM_DPO") = CDate(ulaz("DPO")).Date
+                            n("GKM_DUGUJE") = duguje : n("GKM_POTRAZUJE") = potrazuje : n("GKM_SALDO") = duguje - potrazuje
+                            n("GKM_PDVKNJIGA") = 0 : n("GKM_PDVOSNOVICAULAZ") = 0D : n("GKM_PDVOSNOVICAIZLAZ") = 0D : n("GKM_PDVIZNOS") = 0D : n("GKM_DPDV") = 0D
+                            n("GKM_VRSTAUNOSA") = 0 : n("GKM_KNJIZENO") = True : n("GKM_DATUM_VRIJEME") = Date.Now
+                            Dim k = Red(firma, "Konta", "K_KONTO", konto)
+                            n("K_OPISKONTA") = Tekst(k, "K_OPISKONTA") : n("K_TIPKONTA") = Tekst(k, "K_TIPKONTA")
+                            n("PARTNER") = Tekst(Red(firma, "Partneri", "P_SIFRA", poslano("Partner")), "P_NAZIV") : n("PROTUKONTO") = ""
+                            gk.Rows.Add(n)
+                            Return n
+                        End Function
+            Dim kupac = dodaj(If(poslano("KontoKupca") <> "", poslano("KontoKupca"), Tekst(firmaRed, "KontoKupacBHPravno")), neto + porez, 0D)
+            kupac("GKM_PDVKNJIGA") = CShort(Val(poslano("KIFKupca"))) : kupac("GKM_PDVOSNOVICAIZLAZ") = neto : kupac("GKM_PDVIZNOS") = porez
+            If poslano("KontoKupcaPrelazni") <> "" Then
+                dodaj(poslano("KontoKupcaPrelazni"), 0D, neto + porez)
+            Else
+                For Each prihod In linije.GroupBy(Function(s) Tekst(Red(firma, "Artikli", "ART_SIFRA", s("RMS_SIFRA")), "ART_USLUGEPRIHOD"))
+                    dodaj(prihod.Key, 0D, prihod.Sum(Function(s) SSIznos(s, "RMS_IZLAZVPV")))
+                Next
+                If porez <> 0 Then dodaj(Tekst(firmaRed, "KontoIzlazniPDV"), 0D, porez)
+            End If
+            For Each z In zag.Where(Function(x) linije.Any(Function(s) Tekst(s, "RMZ_ID") = Tekst(x, "RMZ_ID")))
+                z("RMZ_KNJIZENO") = 1 : z("RMZ_VN") = poslano("VN") : z("RMZ_NALOG") = poslano("Nalog") : z("RMZ_DATNALOG") = datNalog
+            Next
+        End SyncLock
+        Return ""
+    End Function
 
 End Class

@@ -179,4 +179,42 @@ Public Class JobsVirmaniTests
         End Try
     End Sub
 
+
+    ' Issue 44: the partners' sheet import (SIF page, partners' option Import Excel): the first sheet adds two partners ("Append"),
+    ' the second gives one kept partner its e-mail ("Update") and passes over a code not kept.
+    <Fact>
+    Public Sub PartnersSheetAddsNewCodesAndUpdatesTheKeptOnes()
+        Using f = Glavna()
+            Dim p = Otvori(Of PartneriForm)(f, f.rpSIF, f.SIFPartneri)
+            Dim uvezi = Sub(nacin As Short, kolone As String(), redovi As String()())
+                            JobsStalna3Tests.Dijalog(Of RMUpitnaImportExcel)(Sub() p.cboOpcije.EditValue = 15S,
+                                                                           Sub(u)
+                                                                               Dim t As New DataTable("List")
+                                                                               For Each k In kolone
+                                                                                   t.Columns.Add(k)
+                                                                               Next
+                                                                               For Each r In redovi
+                                                                                   t.Rows.Add(r)
+                                                                               Next
+                                                                               Dim sheet = u.RennovelExcel.Document.Worksheets.ActiveWorksheet
+                                                                               sheet.Import(t, True, 0, 0)
+                                                                               sheet.Selection = sheet.GetDataRange()
+                                                                               u.rgVrsta.EditValue = nacin
+                                                                               Klik(u.btnSnimi)
+                                                                           End Sub)
+                        End Sub
+            uvezi(0S, {"P_SIFRA", "P_NAZIV", "P_JIB", "P_PIB_LK", "P_ULICA", "P_ZIP", "P_GRADID"},
+                  {({"K-1", "Kupac Jedan", "4200000000011", "200000000011", "Titova 1", "71000", "1"}), ({"K-2", "Kupac Dva", "4200000000022", "200000000022", "Zmaja od Bosne 2", "71000", "1"})})
+            uvezi(1S, {"P_SIFRA", "P_EMAIL"}, {({"K-2", "nabavka@kupac2.ba"}), ({"K-9", "nema@kupac9.ba"})})
+            Dim partner = Function(sifra As String) classPartneri.cachePartneri.Rows.Find(sifra)
+            Assert.True(SacekajDok(Function()
+                                       classPartneri.QueuePartneri(1)
+                                       Return partner("K-2") IsNot Nothing AndAlso Convert.ToString(partner("K-2")("P_EMAIL")) <> ""
+                                   End Function))
+            Assert.Equal({"Kupac Jedan|Titova 1|", "Kupac Dva|Zmaja od Bosne 2|nabavka@kupac2.ba"}, {"K-1", "K-2"}.Select(Function(s) String.Join("|", partner(s)("P_NAZIV"), partner(s)("P_ULICA"), Convert.ToString(partner(s)("P_EMAIL")))))
+            Assert.Null(partner("K-9"))
+            p.Close()
+        End Using
+    End Sub
+
 End Class
