@@ -31,12 +31,12 @@ Partial Public Class Store
     ''' <summary>The answer of an operation of this part, or Nothing for any other operation.</summary>
     Private Function Virmani(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
         Dim gotovo = New Dictionary(Of String, Object) From {{"", ""}}
-        Select Case op.Contract & "." & op.Name
-            Case "ICloudAlati.Virmani_Print"
+        Select Case op.Name
+            Case "Virmani_Print"
                 ' A seed of the print's own family (ScreensATests) is answered as any read.
                 If Kept(firma, "Virmani_Print", False) IsNot Nothing Then Return Nothing
                 Return Procitano(op, ulaz, IspisVirmana(firma, Convert.ToString(ulaz("xNiz"))))
-            Case "ICloudAlati.Virmani_KreiranjeIzPlata"
+            Case "Virmani_KreiranjeIzPlata"
                 SyncLock _lock
                     If CBool(ulaz("bSaBrisanjemPrethodnih")) Then BrisiVirmane(firma, 1)
                     Dim place = PlaceTabele(firma)
@@ -51,7 +51,7 @@ Partial Public Class Store
                     Next
                 End SyncLock
                 Return New Dictionary(Of String, Object) From {{"", True}, {"sMessage", ""}}
-            Case "ICloudAlati.Virmani_KreiranjeIzUgovora"
+            Case "Virmani_KreiranjeIzUgovora"
                 Dim ids = Desifrirano(ulaz("xNizUgovora")).Split(","c).Select(Function(s) s.Trim()).ToList()
                 SyncLock _lock
                     If CBool(ulaz("bBrisiPrethodne")) Then BrisiVirmane(firma, 2)
@@ -63,7 +63,7 @@ Partial Public Class Store
                     Next
                 End SyncLock
                 Return New Dictionary(Of String, Object) From {{"", True}, {"sMessage", ""}}
-            Case "ISolreRel.UgovoriOD_PopulateGridVirmana"
+            Case "UgovoriOD_PopulateGridVirmana"
                 Dim t As New DataTable("UgovoriOD")
                 t.Columns.Add("PLZ_ID", GetType(Integer)) : t.Columns.Add("MJESEC", GetType(Date))
                 For Each u In SSRedovi(firma, "UgovoriOD").OrderBy(Function(x) CInt(x("UG_ID")))
@@ -72,7 +72,7 @@ Partial Public Class Store
                 Dim ds As New DataSet("UgovoriOD")
                 ds.Tables.Add(t)
                 Return New Dictionary(Of String, Object) From {{"", ds}}
-            Case "ICloudAlati.Virmani_Import_Subvencije"
+            Case "Virmani_Import_Subvencije"
                 SyncLock _lock
                     For Each r As DataRow In CType(ulaz("DS"), DataSet).Tables(0).Rows
                         Dim n = NoviVirman(firma, ulaz, 3, Nothing, Convert.ToString(r("Racun")), CDec(VrijednostKolone(r("Iznos"), GetType(Decimal), 0D)), "", "")
@@ -80,7 +80,7 @@ Partial Public Class Store
                     Next
                 End SyncLock
                 Return gotovo
-            Case "ICloudGK.Knjizi"
+            Case "Knjizi"
                 SyncLock _lock
                     Dim gk = Kept(firma, "GKStavke", True).Tables(0)
                     For Each n As DataRow In CType(ulaz("DS"), DataSet).Tables(0).Rows
@@ -90,17 +90,17 @@ Partial Public Class Store
                     Next
                 End SyncLock
                 Return New Dictionary(Of String, Object) From {{"", ulaz("DS")}, {"sMessage", ""}}
-            Case "ICloudGK.GKNalog_ImportXML_ProvjeraPostojanja"
+            Case "GKNalog_ImportXML_ProvjeraPostojanja"
                 SyncLock _lock
                     Dim broj = StavkeNalogaGK(Kept(firma, "GKStavke", True).Tables(0), Convert.ToString(ulaz("VN")), Convert.ToString(ulaz("Nalog")), CDate(ulaz("DatNalog")), False).Count
                     Return New Dictionary(Of String, Object) From {{"", CShort(Math.Min(broj, Short.MaxValue))}}
                 End SyncLock
-            Case "ICloudGK.GKNalog_ImportXML", "ICloudGK.GKNalozi_ImportXLSX"
+            Case "GKNalog_ImportXML", "GKNalozi_ImportXLSX"
                 UvozStavkiGK(firma, CType(ulaz("DS"), DataSet).Tables(0), ulaz.ContainsKey("saBrisanjem") AndAlso CBool(ulaz("saBrisanjem")))
                 Return gotovo
-            Case "ICloudRM.FakturaZbirna_Knjizi"
+            Case "FakturaZbirna_Knjizi"
                 Return New Dictionary(Of String, Object) From {{"", KnjiziZbirnuFakturu(firma, ulaz)}}
-            Case "ICloudSifrarnici.PromjenaSifre_Partneri"
+            Case "PromjenaSifre_Partneri"
                 SyncLock _lock
                     Dim t = Kept(firma, "Partneri", True).Tables(0)
                     Dim stari = t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("P_SIFRA")) = Convert.ToString(ulaz("StaraSifra")))
@@ -108,11 +108,11 @@ Partial Public Class Store
                     If CShort(ulaz("UpdatePostojeceg")) = 0 Then stari("P_SIFRA") = Convert.ToString(ulaz("NovaSifra")) Else t.Rows.Remove(stari)
                 End SyncLock
                 Return New Dictionary(Of String, Object) From {{"", 0}, {"sMessage", ""}}
-            Case "ICloudSifrarnici2.Partneri_ImportExcel_Novi", "ICloudSifrarnici2.ObrJed_ImportExcel_Novi", "ICloudSifrarnici2.ShemeKnjizenja_ImportExcel_Novi"
+            Case "Partneri_ImportExcel_Novi", "ObrJed_ImportExcel_Novi", "ShemeKnjizenja_ImportExcel_Novi"
                 Dim sifrarnik = {({"Partneri", "P_SIFRA"}), ({"ObrJed", "OJ_ID"}), ({"Sheme", Nothing})}(Array.IndexOf({"Partneri", "ObrJed", "ShemeKnjizenja"}, op.Name.Substring(0, op.Name.IndexOf("_"c))))
                 UvozSifrarnika(firma, sifrarnik(0), sifrarnik(1), CType(ulaz("DS"), DataSet).Tables(0), CInt(ulaz("Nacin")) <> 0)
                 Return gotovo
-            Case "ICloudSifrarnici.ObrJed_DodijeliPartnere"
+            Case "ObrJed_DodijeliPartnere"
                 Dim sifre = CType(ulaz("DSPart"), DataSet).Tables(0).Rows.Cast(Of DataRow)().Select(Function(r) Convert.ToString(r("P_SIFRA"))).ToList()
                 SyncLock _lock
                     Dim t = Kept(firma, "Partneri", True).Tables(0)
