@@ -17,7 +17,9 @@
 '   order sent, its kept lines' GKM_KNJIZENO set to bKnjizi); the import of an order's lines from a file
 '   (GKNalog_ImportXML, GKNalozi_ImportXLSX: each row's GKM_ columns a new line under the next id, with its year, balance
 '   and the account's, partner's and cost unit's names; saBrisanjem removes the kept lines of those orders first) and the
-'   check before it (GKNalog_ImportXML_ProvjeraPostojanja: how many lines the order VN, number and year keeps).
+'   check before it (GKNalog_ImportXML_ProvjeraPostojanja: how many lines the order VN, number and year keeps); the
+'   collective invoice's posting (CloudRM FakturaZbirna_Knjizi: the buyer's invoices of the period as one document of the
+'   order sent, KnjiziZbirnuFakturu below).
 ' - The code lists (CloudSifrarnici, CloudSifrarnici2): a partner's new code (PromjenaSifre_Partneri, as Podforme3.vb gives
 '   an article one: merged into an existing code the old partner goes); the sheets' imports (Partneri_ImportExcel_Novi by
 '   P_SIFRA, ObrJed_ImportExcel_Novi by OJ_ID: Nacin 0 adds the rows of new codes, 1 gives the rows kept the values sent,
