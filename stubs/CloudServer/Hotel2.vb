@@ -7,9 +7,7 @@
 ' prices (VPV, MPV). A contract's items from a sheet (CloudSifrarnici2 tbrNeRealSta_ImportExcel_Novi): each row a new item
 ' of the contract ZagID, the article's name and unit from the kept articles; an unknown code refuses the sheet.
 ' The hotel: the journal's print (CloudHotel Zurnal_Print: the journal's lines of the property, day and source, as the
-' journal's list gives them), the guest book (Dnevnik_KnjigaGostijuReport: the checked-in stays that came in the period,
-' domestic (0) or foreign (1) guests by the stay's country against the company's, which the program takes from its city's
-' canton, else 1; 2 all), a stay's vouchers (FrontDesk_VauchersPrint: the parts of its service's package marked as a
+' journal's list gives them), a stay's vouchers (FrontDesk_VauchersPrint: the parts of its service's package marked as a
 ' voucher, COM_VAUCHER), the stays to post to (Boravci_Browse: checked in, not out), a stay's guest (FrontDesk_GetPartnerMain:
 ' the guest, else the company), the groups (FrontDesk_PopulateGrupe: the property's events, "<*>" 0 first), a room type
 ' and category's service and price (FrontDesk_GetTipKatCijena: its first active rate in the warehouse and its price there),
@@ -97,23 +95,6 @@ Partial Public Class Store
                     Dim linije = CType(HotelObracun(firma, New Operacija With {.Contract = op.Contract, .Name = "Zurnal_PopulateGrid"}, upit)(""), DataSet).Tables(0)
                     Dim kolone = {"Z_DATUM", "Soba", "POSS_OSOBAIME", "Z_SIFRA", "Naziv", "JM", "Z_KOL", "Z_CIJENA", "Z_DUGUJE", "Z_POTRAZUJE", "NP_NAZIV", "Z_OPIS"}.Where(Function(k) linije.Columns.Contains(k)).ToArray()
                     odgovor.Tables.Add(linije.DefaultView.ToTable("Zurnal", False, kolone))
-                Case "Dnevnik_KnjigaGostijuReport"
-                    Dim grad = Red(firma, "Gradovi", "GRAD_ID", Tekst(Red(firma, "MojaFirma", Nothing, Nothing), "GradID"))
-                    Dim kanton = If(grad Is Nothing, Nothing, Red(firma, "Kantoni", "KANTON_ID", grad("KANTON_ID")))
-                    Dim domaca = If(kanton Is Nothing, "1", s(kanton("DRZAVA_ID")))
-                    Dim t = odgovor.Tables.Add("KnjigaGostiju")
-                    For Each k In {"POSS_ID", "POSS_OSOBAIME", "POSS_ADRESA", "DRZAVA", "POSS_BROJDOK", "POSS_SPOL", "POSS_MJESTOROD", "SOBA"}
-                        t.Columns.Add(k)
-                    Next
-                    For Each k In {"POSS_DATROD", "DOLAZAK", "ODLAZAK"}
-                        t.Columns.Add(k, GetType(Date))
-                    Next
-                    Dim vrsta = CInt(v("Vrsta"))
-                    For Each p In svi("Posjete").Where(Function(x) True.Equals(x("POSS_CHECKIN")) AndAlso dan(x, "POSS_ODBOR", "POSS_ODREZ") >= CDate(v("OdDat")).Date AndAlso dan(x, "POSS_ODBOR", "POSS_ODREZ") <= CDate(v("DoDat")).Date AndAlso
-                                                          (vrsta = 2 OrElse (s(x("POSS_DRZAVAID")) = domaca) = (vrsta = 0))).OrderBy(Function(x) dan(x, "POSS_ODBOR", "POSS_ODREZ")).ThenBy(Function(x) CInt(x("POSS_ID")))
-                        t.Rows.Add(p("POSS_ID"), p("POSS_OSOBAIME"), p("POSS_ADRESA"), naziv("Drzave", "DRZAVA_ID", p("POSS_DRZAVAID"), "DR_IME"), p("POSS_BROJDOK"), p("POSS_SPOL"), p("POSS_MJESTOROD"),
-                                   naziv("Sobe", "ID", p("POSS_SOB_ID"), "Broj"), p("POSS_DATROD"), dan(p, "POSS_ODBOR", "POSS_ODREZ"), dan(p, "POSS_DOBOR", "POSS_DOREZ"))
-                    Next
                 Case "FrontDesk_VauchersPrint"
                     Dim p = Red(firma, "Posjete", "POSS_ID", v("PossID"))
                     Dim t = odgovor.Tables.Add("Vaucheri")

@@ -110,21 +110,43 @@ Public Class JobsIspisTests
         Assert.Equal(FormatNumber(25, 0), r.lblMarzaPosT.Text)
     End Sub
 
-    ' A tender's print (UgovoriTenderiForm print -> TenderReport) of contract T-7 with two lines, its data as the
-    ' service's DTTender: the report header shows the contract's number and date from the first row, and the row-number
+    ' A tender's print (UgovoriTenderiForm print -> TenderReport, Tender_Report): contract T-7 with two items saved through
+    ' the contracts' screen; the report header shows the contract's number and date from the first row, and the row-number
     ' column (a RecordNumber summary with no field) numbers the lines 1 and 2.
     <Fact>
     Public Sub TenderPrintShowsTheContractInItsHeaderAndNumbersItsLines()
         Pokreni(JobsAlatiTests.Podaci())
+        JobsAlatiTests.Sifre()
+        Dim id As Integer
+        Using f As New MainForm
+            Dim h = f.Handle
+            ' With its handle before it loads, as JobsAlatiTests' contract: Mono runs Invoke on the caller without one.
+            Dim s = Otvori(Of UgovoriTenderiForm)(f, f.rpALATI, f.ALUgovoriKupci)
+            Dim hs = s.Handle
+            Dim u = JobsAlatiTests.Ucitaj(s)
+            Assert.True(SacekajDok(Function() TypeOf u.GCZag.DataSource Is DataTable))
+            Klik(u.btnNovoZaglavlje)
+            u.txtBroj.Text = "T-7"
+            u.deDatum.EditValue = New Date(gUserGodina, 3, 2)
+            u.MRUNaslov.Text = "Tender"
+            ZatvoriPoruke(Sub() JobsAlatiTests.Unesi(u.txtPartner, "K1"))
+            Assert.Empty(JobsAlatiTests.TekstoviPoruka(Sub() Klik(u.btnSnimiZag)))
+            Assert.True(SacekajDok(Function() CInt(u.GVZag.GetRowCellValue(0, u.colUG_ID)) > 0))
+            id = CInt(u.GVZag.GetRowCellValue(0, u.colUG_ID))
+            Klik(u.btnNovaStavka)
+            For Each stavka In {({"A1", "10", "1"}), ({"A2", "5", "2"})}
+                JobsAlatiTests.Unesi(u.txtSifra, stavka(0))
+                u.ceKolicina.EditValue = CDec(stavka(1))
+                u.ceVPC.EditValue = CDec(stavka(2))
+                Assert.Empty(JobsAlatiTests.TekstoviPoruka(Sub() Klik(u.btnSnimiSta)))
+            Next
+            Assert.True(SacekajDok(Function() u.GVSta.RowCount = 2 AndAlso {0, 1}.All(Function(i) CInt(u.GVSta.GetRowCellValue(i, u.colUGS_ID)) > 0)))
+            Klik(u.btnOtkaziSta)
+            Sacekaj(5)
+            u.Close()
+        End Using
         Dim r As TenderReport = Nothing
-        ZatvoriPoruke(Sub() r = New TenderReport(1))
-        r.DS_Reports1.Tables.Clear()
-        Dim t = r.DS_Reports1.Tables.Add("DTTender")
-        For Each k In {"UG_BROJUGOVORA", "UG_DATUMUGOVORA", "UG_ANEXUGOVORA", "UG_ZAVRSETKA", "UG_NASLOV", "UG_NAPOMENA", "UGS_SIFRA", "ArtikalNaziv", "UGS_TRAZENAKOLICINA", "UGS_UGOVORENAVPC", "UGS_UGOVORENAMPC", "VPV", "MPV"}
-            t.Columns.Add(k, If(k.StartsWith("UGS_T") OrElse k.StartsWith("UGS_U") OrElse k.EndsWith("PV"), GetType(Decimal), If(k = "UG_DATUMUGOVORA", GetType(Date), GetType(String))))
-        Next
-        t.Rows.Add("T-7", New Date(2026, 3, 2), "", "", "Tender", "", "A1", "Mlijeko", 10, 1, 1.17, 10, 11.7)
-        t.Rows.Add("T-7", New Date(2026, 3, 2), "", "", "Tender", "", "A2", "Hljeb", 5, 2, 2.34, 10, 11.7)
+        ZatvoriPoruke(Sub() r = New TenderReport(id))
         r.CreateDocument()
         Dim ispis = Redovi(r.Pages)
         Dim tekst = String.Join("|", ispis.SelectMany(Function(x) x))

@@ -1,0 +1,176 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports LineWin
+
+' The prints and checks that the stand-in server now works out from what was kept (issues 43 and 44, the hotel's,
+' travel orders', production's and service's part: stubs/CloudServer/Hotel2.vb, Proizvodnja.vb): each job run through
+' its screen as a person runs it, its data saved through the program, the print read from its preview (its PDF) or the
+' screen's own grid.
+Public Class JobsHotel5Tests
+    Implements IDisposable
+
+    Private server As CloudServer.Server
+
+    Public Sub New()
+        gMyDocFolder = Path.Combine(Path.GetTempPath(), "JobsHotel5Docs_" & Guid.NewGuid().ToString("N")) & "\"
+        Prijavi()
+    End Sub
+
+    ''' <summary>Starts the stand-in server on a seed folder (each test its own).</summary>
+    Private Sub Pokreni(ByVal seed As String)
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, seed, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        JobsHotelTests.SacekajUcitavanja()
+        If server IsNot Nothing Then server.Stop()
+        GL_ROBNO = 0
+        GL_PRO = 0
+    End Sub
+
+    ' The truck travel orders (AL page, issue 43): two saved, the print of the focused one (ALPutniVozilaTeretniReport,
+    ' PutniTeretni_Print) shows its number, driver, route and vehicle, not the other's.
+    <Fact>
+    Public Sub TruckTravelOrderPrintShowsItsNumberDriverRouteAndVehicle()
+        Pokreni(JobsAlatiTests.Podaci())
+        Using f As New MainForm
+            Dim t = JobsFUPlaTests.Pokreni(Of PutniVozilaTeretniForm)(f, f.rpALATI, f.ALPutniTeretni)
+            For Each par In {({"0001/2026", "Mujo Mujic", "Sarajevo - Split", "MAN TGX", "TG-123"}), ({"0002/2026", "Suljo Suljic", "Mostar - Zagreb", "Volvo FH", "VO-456"})}
+                Klik(t.btnNovi)
+                t.txtPV_BROJ.Text = par(0) : t.txtPV_VOZAC.Text = par(1) : t.txtPV_RELACIJA.Text = par(2) : t.txtPV_VOZILO.Text = par(3) : t.txtPV_REGISTRACIJA.Text = par(4)
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(t.btnIzmjeni)))
+            Next
+            t.GView.FocusedRowHandle = t.GView.LocateByValue(0, t.colPV_BROJ, "0001/2026")
+            Dim tekst = JobsBezMenija2Tests.TekstPregleda(Sub() Klik(t.btnPrintaj))
+            For Each vrijednost In {"0001/2026", "Mujo Mujic", "Sarajevo - Split", "MAN TGX", "TG-123"}
+                Assert.Contains(vrijednost, tekst)
+            Next
+            Assert.DoesNotContain("Suljo", tekst)
+            t.Close()
+        End Using
+    End Sub
+
+    ' The hotel journal's print (HotelZurnalForm's print menu, Zurnal_Print): the day's minibar drinks of two stays print
+    ' with their guests, room and service in the whole journal and among the extras, none among the cash desk's lines.
+    <Fact>
+    Public Sub HotelJournalPrintShowsTheDaysLinesOfTheChosenSource()
+        Pokreni(JobsHotelTests.Skladista())
+        Using f = JobsHotelTests.Glavna()
+            JobsHotelTests.Hotel(f)
+            JobsHotelTests.TipoviKategorije(f)
+            JobsHotelTests.SobeHotela(f)
+            JobsHotelTests.Pica(f, JobsHotelTests.Boravci(f, {"G1", "G2"}), {2, 1})
+            Dim z = Otvori(Of HotelZurnalForm)(f, f.rpHOTEL, f.hotZurnal)
+            For Each stavka In {z.print_Zurnal, z.print_Extra}
+                Dim tekst = JobsBezMenija2Tests.TekstPregleda(Sub() JobsStalnaTests.KlikStavke(stavka))
+                For Each vrijednost In {"Ana Anic", "Marko Maric", "Mineralna voda", "101", "102"}
+                    Assert.Contains(vrijednost, tekst)
+                Next
+            Next
+            Assert.DoesNotContain("Ana Anic", JobsBezMenija2Tests.TekstPregleda(Sub() JobsStalnaTests.KlikStavke(z.print_Blagajna)))
+            z.Close()
+        End Using
+    End Sub
+
+    ' The hotel's resources with overbooking (ResourcesForm, ceOverBooking): two stays in room 101 today leave its
+    ' type and category no free room today (two rooms, two stays) and room 101 overbooked by one; tomorrow both are free.
+    <Fact>
+    Public Sub HotelResourcesOverbookingCountsTheStaysAgainstTheRooms()
+        Pokreni(JobsHotelTests.Skladista())
+        Using f = JobsHotelTests.Glavna()
+            JobsHotelTests.Hotel(f)
+            JobsHotelTests.TipoviKategorije(f)
+            JobsHotelTests.SobeHotela(f)
+            ' Each walk-in takes the first room of the list: both in 101.
+            JobsHotelTests.Boravci(f, {"G1"})
+            JobsHotelTests.Boravci(f, {"G2"})
+            Dim r = Otvori(Of ResourcesForm)(f, f.rpHOTEL, f.hotResources)
+            Dim zbir = Function(uslov As Func(Of DataRow, Boolean)) CType(r.PG.DataSource, DataTable).Rows.Cast(Of DataRow)().Where(uslov).Sum(Function(x) CInt(x("Brojac")))
+            r.ceOverBooking.Checked = True
+            Assert.Equal(0, zbir(Function(x) CDate(x("Datum")).Date = Today))
+            Assert.Equal(2, zbir(Function(x) CDate(x("Datum")).Date = Today.AddDays(1)))
+            r.ceSobe.Checked = True
+            Assert.Equal(-1, zbir(Function(x) CDate(x("Datum")).Date = Today AndAlso CStr(x("Broj")) = "101"))
+            Assert.Equal(1, zbir(Function(x) CDate(x("Datum")).Date = Today AndAlso CStr(x("Broj")) = "102"))
+            r.Close()
+        End Using
+    End Sub
+
+    ' A norm's print (PRO page NormativiForm, btnPrint -> RMNormativReport, Report_Normativ): the norm of A1 saved with its
+    ' two materials prints the product and both materials.
+    <Fact>
+    Public Sub NormPrintShowsTheProductAndItsMaterials()
+        Pokreni(JobsAlatiTests.Podaci())
+        JobsAlatiTests.Sifre()
+        GL_PRO = 1
+        Using f As New MainForm
+            Dim h = f.Handle
+            ' With its handle before it loads (as JobsAlatiTests' splits): Mono runs Invoke on the caller without one.
+            Dim s = Otvori(Of NormativiForm)(f, f.rpPRO, f.btnPRONormativi)
+            Dim hs = s.Handle
+            Dim n = JobsAlatiTests.Ucitaj(s)
+            Assert.True(SacekajDok(Function() n.GCZag.DataSource IsNot Nothing))
+            Klik(n.btnNovoZaglavlje)
+            Assert.True(JobsAlatiTests.Unesi(n.txtSifra2, "A1"))
+            Assert.Empty(JobsAlatiTests.TekstoviPoruka(Sub() Klik(n.btnSnimiZag)))
+            Assert.True(SacekajDok(Function() n.GVZag.RowCount = 1 AndAlso CInt(n.GVZag.GetFocusedRowCellValue(n.colNOZ_ID)) > 0))
+            Klik(n.btnNovaStavka)
+            For Each st In {({"A2", 0.6D}), ({"A3", 0.4D})}
+                Assert.True(JobsAlatiTests.Unesi(n.txtSifra, st(0)))
+                n.ceKolicina.EditValue = st(1)
+                Assert.Empty(JobsAlatiTests.TekstoviPoruka(Sub() Klik(n.btnSnimiSta)))
+                Assert.True(SacekajDok(Function() Enumerable.Range(0, n.GVSta.RowCount).All(Function(i) CInt(n.GVSta.GetRowCellValue(i, n.colNOS_ID)) > 0)))
+            Next
+            Klik(n.btnOtkaziSta)
+            Assert.True(SacekajDok(Function() n.GVSta.RowCount = 2))
+            Dim tekst = JobsBezMenija2Tests.TekstPregleda(Sub() Klik(n.btnPrint))
+            For Each vrijednost In {"A1", "Mlijeko", "A2", "Hljeb", "A3", "Kutija"}
+                Assert.Contains(vrijednost, tekst)
+            Next
+            n.Close()
+        End Using
+    End Sub
+
+    ''' <summary>A production warehouse (3) beside the wholesale one, the user's right on it, and the articles' prices there.</summary>
+    Private Shared Function Proizvodnja() As String
+        Dim folder = JobsAlatiTests.Podaci()
+        File.WriteAllText(Path.Combine(folder, "Sklad.xml"), "<Sklad><tblSklad><SKL_ID>1</SKL_ID><SKL_NAZIV>Veleprodaja centar</SKL_NAZIV><SKL_VRSTA_SKLADISTA>1</SKL_VRSTA_SKLADISTA><SKL_AKTIVNO>1</SKL_AKTIVNO><SKH_OBRJED>1</SKH_OBRJED></tblSklad>" &
+                          "<tblSklad><SKL_ID>3</SKL_ID><SKL_NAZIV>Pogon proizvodnje</SKL_NAZIV><SKL_VRSTA_SKLADISTA>3</SKL_VRSTA_SKLADISTA><SKL_AKTIVNO>1</SKL_AKTIVNO><SKH_OBRJED>1</SKH_OBRJED></tblSklad></Sklad>")
+        File.WriteAllText(Path.Combine(folder, "SkladUserRights.xml"), "<SkladUserRights><tblSkladUserRights><SUR_ID>1</SUR_ID><SUR_USERID>" & GetUser.UserID & "</SUR_USERID><SUR_SKLADISTE>1</SUR_SKLADISTE><SUR_VRSTAPRAVA>4</SUR_VRSTAPRAVA></tblSkladUserRights>" &
+                          "<tblSkladUserRights><SUR_ID>2</SUR_ID><SUR_USERID>" & GetUser.UserID & "</SUR_USERID><SUR_SKLADISTE>3</SUR_SKLADISTE><SUR_VRSTAPRAVA>4</SUR_VRSTAPRAVA></tblSkladUserRights></SkladUserRights>")
+        File.WriteAllText(Path.Combine(folder, "SkladCijene_Stream.xml"), "<SkladCijene_Stream>" & String.Concat(From s In {1, 3} From a In {({"A1", "8", "10", "11.70"}), ({"A2", "4", "5", "5.85"})}
+                                                                                                       Select String.Format("<tblSkladCijene><SKC_SKLADISTE>{0}</SKC_SKLADISTE><SKC_SIFRA>{1}</SKC_SIFRA><SKC_NC>{2}</SKC_NC><SKC_CIJENABEZ>{3}</SKC_CIJENABEZ><SKC_CIJENASA>{4}</SKC_CIJENASA><SKC_AKTIVNO>true</SKC_AKTIVNO></tblSkladCijene>", s, a(0), a(1), a(2), a(3))) & "</SkladCijene_Stream>")
+        Return folder
+    End Function
+
+    ' A work order's number (PRO page RadniNalogForm, DaLiRadniNalogSaOvimBrojemVecPostoji, issue 44's checks that never
+    ' fired): order 1 of production warehouse 3 saved, a second order under the same number is refused with a warning and
+    ' not saved; under number 2 it saves.
+    <Fact>
+    Public Sub WorkOrderUnderAnotherOrdersNumberIsRefused()
+        Pokreni(Proizvodnja())
+        JobsAlatiTests.Sifre()
+        classTarife.QueueTarife(1)
+        GL_ROBNO = 1
+        GL_PRO = 1
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim r = JobsAlatiTests.Pokreni(Of RadniNalogForm)(f, f.rpPRO, f.btnPRORadniNalozi)
+            Sacekaj(5)
+            Assert.True(JobsProizvodnjaTests.Ucitan(r))
+            For Each par In {({"1", "0", "1"}), ({"1", "1", "1"}), ({"2", "0", "2"})}
+                ZatvoriPoruke(Sub() Klik(r.btnNovoZaglavlje))
+                r.LookUpSkladistaNa.EditValue = 3S
+                Assert.Equal(1, JobsProizvodnjaTests.Proizvodi(Sub() Klik(r.btnNoviArtikal), "A1", 10D))
+                r.txtBroj.Text = par(0)
+                Assert.True(JobsProizvodnjaTests.Ucitan(r))
+                Assert.Equal(CInt(par(1)), ZatvoriPoruke(Sub() Klik(r.btnSnimiZag)))
+                If par(1) = "1" Then ZatvoriPoruke(Sub() Klik(r.btnOtkaziZag))
+                Assert.True(SacekajDok(Function() r.GVZag.RowCount = CInt(par(2))))
+            Next
+            ZatvoriPoruke(Sub() r.Close())
+        End Using
+    End Sub
+
+End Class
