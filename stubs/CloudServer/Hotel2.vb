@@ -93,7 +93,7 @@ Partial Public Class Store
                     ' The journal list's lines of the day (Hotel.vb), in the columns a journal prints.
                     Dim upit As New Dictionary(Of String, Object) From {{"ObjekatID", v("ObjekatID")}, {"POSS_ID", 0}, {"VrstaID", v("SourceID")}, {"Datum", v("Datum")}, {"DoDatum", v("Datum")}}
                     Dim linije = CType(HotelObracun(firma, New Operacija With {.Contract = op.Contract, .Name = "Zurnal_PopulateGrid"}, upit)(""), DataSet).Tables(0)
-                    Dim kolone = {"Z_DATUM", "Soba", "POSS_OSOBAIME", "Z_SIFRA", "Naziv", "JM", "Z_KOL", "Z_CIJENA", "Z_DUGUJE", "Z_POTRAZUJE", "NP_NAZIV", "Z_OPIS"}.Where(Function(k) linije.Columns.Contains(k)).ToArray()
+                    Dim kolone = {"Soba", "POSS_OSOBAIME", "Naziv", "Z_KOL", "Z_DUGUJE", "Z_POTRAZUJE", "NP_NAZIV"}.Where(Function(k) linije.Columns.Contains(k)).ToArray()
                     odgovor.Tables.Add(linije.DefaultView.ToTable("Zurnal", False, kolone))
                 Case "FrontDesk_VauchersPrint"
                     Dim p = Red(firma, "Posjete", "POSS_ID", v("PossID"))
@@ -146,10 +146,12 @@ Partial Public Class Store
                     t.Columns.Add("Datum", GetType(Date))
                     Dim tip = s(v("MyTip")), kat = s(v("MyKat"))
                     Dim odgovara = Function(tp As Object, kt As Object) ({"", "%"}.Contains(tip) OrElse s(tp) = tip) AndAlso ({"", "%"}.Contains(kat) OrElse s(kt) = kat)
-                    Dim sobe = svi("Sobe").Where(Function(x) s(x("ObjekatID")) = s(v("ObjekatID")) AndAlso odgovara(x("Tip"), x("Kat"))).OrderBy(Function(x) s(x("Broj"))).ToList()
+                    ' The property (the types and categories' call sends it as Skladiste).
+                    Dim objekat = s(If(v("ObjekatID"), v("Skladiste")))
+                    Dim sobe = svi("Sobe").Where(Function(x) s(x("ObjekatID")) = objekat AndAlso odgovara(x("Tip"), x("Kat"))).OrderBy(Function(x) s(x("Broj"))).ToList()
                     Dim status = Function(r As DataRow, k As String) If(r.Table.Columns.Contains(k) AndAlso Not IsDBNull(r(k)), CInt(r(k)), 0)
                     Dim poSobama = op.Name.Contains("Po_Sobama")
-                    Dim boravci = svi("Posjete").Where(Function(x) s(x("POSS_OBJEKATID")) = s(v("ObjekatID")) AndAlso odgovara(x("POSS_SOB_TIP"), x("POSS_SOB_KAT")) AndAlso
+                    Dim boravci = svi("Posjete").Where(Function(x) s(x("POSS_OBJEKATID")) = objekat AndAlso odgovara(x("POSS_SOB_TIP"), x("POSS_SOB_KAT")) AndAlso
                                                            (Not poSobama OrElse sobe.Any(Function(r) s(r("ID")) = s(x("POSS_SOB_ID"))))).ToList()
                     Dim d = CDate(v("OdDat")).Date
                     While d <= CDate(v("DoDat")).Date

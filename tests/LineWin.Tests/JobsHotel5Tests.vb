@@ -64,11 +64,12 @@ Public Class JobsHotel5Tests
             Dim z = Otvori(Of HotelZurnalForm)(f, f.rpHOTEL, f.hotZurnal)
             For Each stavka In {z.print_Zurnal, z.print_Extra}
                 Dim tekst = JobsBezMenija2Tests.TekstPregleda(Sub() JobsStalnaTests.KlikStavke(stavka))
-                For Each vrijednost In {"Ana Anic", "Marko Maric", "Mineralna voda", "101", "102"}
+                ' (a cell's words wrap: each word on its own)
+                For Each vrijednost In {"Ana", "Anic", "Marko", "Maric", "Mineralna", "101", "102"}
                     Assert.Contains(vrijednost, tekst)
                 Next
             Next
-            Assert.DoesNotContain("Ana Anic", JobsBezMenija2Tests.TekstPregleda(Sub() JobsStalnaTests.KlikStavke(z.print_Blagajna)))
+            Assert.DoesNotContain("Anic", JobsBezMenija2Tests.TekstPregleda(Sub() JobsStalnaTests.KlikStavke(z.print_Blagajna)))
             z.Close()
         End Using
     End Sub
@@ -123,7 +124,13 @@ Public Class JobsHotel5Tests
                 Assert.True(SacekajDok(Function() Enumerable.Range(0, n.GVSta.RowCount).All(Function(i) CInt(n.GVSta.GetRowCellValue(i, n.colNOS_ID)) > 0)))
             Next
             Klik(n.btnOtkaziSta)
-            Assert.True(SacekajDok(Function() n.GVSta.RowCount = 2))
+            Sacekaj(10)
+            n.Close()
+            ' Reopened, as a person comes back to print: the norm and its two lines.
+            s = Otvori(Of NormativiForm)(f, f.rpPRO, f.btnPRONormativi)
+            hs = s.Handle
+            n = JobsAlatiTests.Ucitaj(s)
+            Assert.True(SacekajDok(Function() n.GVZag.RowCount = 1 AndAlso n.GVSta.RowCount = 2 AndAlso n.btnPrint.Enabled))
             Dim tekst = JobsBezMenija2Tests.TekstPregleda(Sub() Klik(n.btnPrint))
             For Each vrijednost In {"A1", "Mlijeko", "A2", "Hljeb", "A3", "Kutija"}
                 Assert.Contains(vrijednost, tekst)
