@@ -63,7 +63,7 @@ Partial Public Class Store
                     Next
                     Dim z = Red(firma, "TenderiZag", "UG_ID", v("Tender"))
                     Dim broj = Function(r As DataRow, k As String) If(IsDBNull(r(k)), 0D, CDec(r(k)))
-                    For Each st In svi("TenderiSta").Where(Function(x) z IsNot Nothing AndAlso s(x("UG_ID")) = s(z("UG_ID"))).OrderBy(Function(x) CInt(x("UGS_ID")))
+                    For Each st In svi("TenderiSta").Where(Function(x) z IsNot Nothing AndAlso s(x("UG_ID")) = s(z("UG_ID")))
                         Dim n = t.NewRow()
                         For Each k In {"UG_BROJUGOVORA", "UG_ANEXUGOVORA", "UG_NASLOV", "UG_NAPOMENA", "UG_DATUMUGOVORA", "UG_ZAVRSETKA"}
                             n(k) = z(k)
