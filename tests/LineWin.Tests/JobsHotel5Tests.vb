@@ -174,8 +174,10 @@ Public Class JobsHotel5Tests
                 Assert.True(JobsProizvodnjaTests.Ucitan(r))
                 Assert.Equal(CInt(par(1)), ZatvoriPoruke(Sub() Klik(r.btnSnimiZag)))
                 If par(1) = "1" Then ZatvoriPoruke(Sub() Klik(r.btnOtkaziZag))
-                Assert.True(SacekajDok(Function() r.GVZag.RowCount = CInt(par(2))))
+                ' Each saved order with its server id (the save's answer handled before the screen closes).
+                Assert.True(SacekajDok(Function() r.GVZag.RowCount = CInt(par(2)) AndAlso Enumerable.Range(0, r.GVZag.RowCount).All(Function(i) CInt(r.GVZag.GetRowCellValue(i, r.colRMZ_ID)) > 0)))
             Next
+            JobsHotelTests.SacekajUcitavanja()
             ZatvoriPoruke(Sub() r.Close())
         End Using
     End Sub
