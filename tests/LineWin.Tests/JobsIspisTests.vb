@@ -134,13 +134,16 @@ Public Class JobsIspisTests
             Assert.True(SacekajDok(Function() CInt(u.GVZag.GetRowCellValue(0, u.colUG_ID)) > 0))
             id = CInt(u.GVZag.GetRowCellValue(0, u.colUG_ID))
             Klik(u.btnNovaStavka)
+            Dim unesene = 0
             For Each stavka In {({"A1", "10", "1"}), ({"A2", "5", "2"})}
+                unesene += 1
                 JobsAlatiTests.Unesi(u.txtSifra, stavka(0))
                 u.ceKolicina.EditValue = CDec(stavka(1))
                 u.ceVPC.EditValue = CDec(stavka(2))
                 Assert.Empty(JobsAlatiTests.TekstoviPoruka(Sub() Klik(u.btnSnimiSta)))
+                ' Each item kept before the next is entered (the saves answer on threads of their own).
+                Assert.True(SacekajDok(Function() u.GVSta.RowCount = unesene AndAlso Enumerable.Range(0, unesene).All(Function(i) CInt(u.GVSta.GetRowCellValue(i, u.colUGS_ID)) > 0)))
             Next
-            Assert.True(SacekajDok(Function() u.GVSta.RowCount = 2 AndAlso {0, 1}.All(Function(i) CInt(u.GVSta.GetRowCellValue(i, u.colUGS_ID)) > 0)))
             Klik(u.btnOtkaziSta)
             Sacekaj(5)
             u.Close()
