@@ -18,6 +18,9 @@
 ' A vehicle's service history (CloudServisiVozila Report_HistorijaVozila, VozilaHistorijaReport): table DTServisiVozila,
 ' a row for each line of the vehicle's kept work orders (Nalozi_Zag, Nalozi_Sta: Servis.vb): the order's number, date, km
 ' at intake and note, the line's kind of service (its id), article, name and quantity; no price is kept (CIJENA, IZNOS 0).
+' A work orders' materials against the stock (CloudRMServisi5 RN_ProvjeraMaterijalaPoDokumentu, ResponseForm): each material
+' line of the orders sent with the article's stock in the warehouse sent from the other kept documents (in less out,
+' DOSTUPNO) and the share of the need it covers (POSTOTAK, at most 100).
 ' The lists of the service invoice wizard (CloudRMServisi PopulateGridRNServisaZaServise, PopulateGridRNZaServise;
 ' FaktureServisiForm): the warehouse's kept service work orders (kind 96) or production work orders (95) with the customer's
 ' name and their lines' values out.
@@ -151,6 +154,28 @@ Partial Public Class Store
                         Next
                     Next
                     Return New Dictionary(Of String, Object) From {{"", ispis}, {"sMessage", ""}}
+                Case "RN_ProvjeraMaterijalaPoDokumentu"
+                    ' Each material line of the work orders sent (ids comma-joined) against the article's stock in the warehouse
+                    ' sent: what the other kept documents of that warehouse took in less gave out.
+                    Dim t = ispis.Tables.Add("Stavke")
+                    For Each k In {"RMZ_DOK", "RMZ_DATDOKPRATECI", "RMS_SIFRA", "ART_NAZIV"}
+                        t.Columns.Add(k)
+                    Next
+                    t.Columns.Add("RMZ_ID", GetType(Integer)) : t.Columns.Add("RMZ_DATDOK", GetType(Date))
+                    For Each k In {"RMS_IZLAZ", "DOSTUPNO", "POSTOTAK"}
+                        t.Columns.Add(k, GetType(Decimal))
+                    Next
+                    Dim ids = s(v("nizIDjeva")).Split(","c).Select(Function(x) x.Trim()).ToList()
+                    Dim skladiste = zag.Rows.Cast(Of DataRow)().Where(Function(z) s(z("RMZ_SKLADISTE")) = s(v("SklID")) AndAlso s(z("RMZ_VD")) <> "95").Select(Function(z) s(z("RMZ_ID"))).ToList()
+                    Dim stanje = Function(sifra As Object) sta.Rows.Cast(Of DataRow)().Where(Function(x) s(x("RMS_SIFRA")) = s(sifra) AndAlso skladiste.Contains(s(x("RMZ_ID")))).Sum(Function(x) broj(x, "RMS_ULAZ") - broj(x, "RMS_IZLAZ"))
+                    For Each z In zag.Rows.Cast(Of DataRow)().Where(Function(x) ids.Contains(s(x("RMZ_ID"))))
+                        For Each st In sta.Select("RMZ_ID = " & CInt(z("RMZ_ID")), "RMS_ID")
+                            Dim treba = broj(st, "RMS_IZLAZ"), ima = stanje(st("RMS_SIFRA"))
+                            t.Rows.Add(z("RMZ_DOK"), Tekst(z, "RMZ_DATDOKPRATECI"), st("RMS_SIFRA"), naziv("Artikli", "ART_SIFRA", st("RMS_SIFRA"), "ART_NAZIV"), z("RMZ_ID"), z("RMZ_DATDOK"),
+                                       treba, ima, If(treba = 0, 100D, Math.Round(Math.Max(0D, Math.Min(100D, ima / treba * 100D)), 2)))
+                        Next
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", ispis}}
                 Case "PopulateGridRNServisaZaServise", "PopulateGridRNZaServise"
                     Dim t As New DataTable("RN")
                     t.Columns.Add("RMZ_ID", GetType(Integer)) : t.Columns.Add("RMZ_DATDOK", GetType(Date))
