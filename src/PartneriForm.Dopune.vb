@@ -51,6 +51,10 @@ Partial Public Class PartneriForm
     ''' </summary>
     Private Sub PartneriForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If mojPoziv = PoziviPartnerForm.Radnici Then myFilter = "P_TIP = '256'"
+        ' The city look-up that Snimi reads (P_GRADID, G_GRADIME): the cities of the code list, as MojaFirmaForm's.
+        LookUpGrad.Properties.DataSource = classDrzaveKantoniOpcine.PopulateLookupGradEx()
+        LookUpGrad.Properties.ValueMember = "GRAD_ID"
+        LookUpGrad.Properties.DisplayMember = "G_GRADIME"
         PopulateGrid()
     End Sub
 

@@ -27,7 +27,7 @@ Partial Public Class classCjenovnik
                     Group Join bar In classArtikal.cacheArtikalBarkodovi
                               On art("ART_SIFRA") Equals bar("ART_SIFRA") Into artbar = Group
                     From bar In artbar.DefaultIfEmpty()
-                    Where skc("SKC_SKL_ID") = ZaSkladiste
+                    Where skc("SKC_SKLADISTE") = ZaSkladiste
                     Select NAZIV = art("ART_NAZIV"), VPC = skc("SKC_CIJENABEZ"), BARKOD = If(bar Is Nothing, String.Empty, bar("ART_BARKOD"))
 
             If q IsNot Nothing Then
@@ -87,7 +87,7 @@ Partial Public Class classCjenovnik
                     Group Join bar In classArtikal.cacheArtikalBarkodovi
                               On art("ART_SIFRA") Equals bar("ART_SIFRA") Into artbar = Group
                     From bar In artbar.DefaultIfEmpty()
-                    Where skc("SKC_SKL_ID") = ZaSkladiste
+                    Where skc("SKC_SKLADISTE") = ZaSkladiste
                     Select SIFRA = art("ART_SIFRA"), NAZIV = art("ART_NAZIV"), MPC = skc("SKC_CIJENASA"), BARKOD = If(bar Is Nothing, String.Empty, bar("ART_BARKOD"))
 
             If q IsNot Nothing Then

@@ -23,7 +23,8 @@ Partial Public Class Store
         {"Artikal", "Artikli"}, {"GridNormativiZag", "ZagNormativi"}, {"GridNormativiSta", "StaNormativi"}, {"Cijena", "SkladCijene_Stream"}, {"StalnaSredstva", "Stalna"},
         {"VrstaNaloga", "VrsteNaloga"}, {"Drzava", "Drzave"}, {"NacinPlacanja", "NaciniPlacanja"}, {"ArtikliGrupe", "GrupeArtikala"},
         {"Politike", "DownloadPolitike"}, {"Politike_New_DT", "DownloadPolitike"}, {"GrupuKarticu", "GrupeKartica"},
-        {"NormeMat", "NormeMaterijal"}, {"NormeMas", "NormeMasine"}, {"ShemuKnjizenja", "Sheme"}}
+        {"NormeMat", "NormeMaterijal"}, {"NormeMas", "NormeMasine"}, {"ShemuKnjizenja", "Sheme"},
+        {"Kanton", "Kantoni"}, {"Grad", "Gradovi"}, {"BarKod", "BarKode"}, {"Barkod_SviZaArtikal", "BarKode"}, {"SkladAkcija", "SkladAkcije"}}
 
     ' company -> family -> kept data
     Private ReadOnly _podaci As New Dictionary(Of String, Dictionary(Of String, DataSet))(StringComparer.OrdinalIgnoreCase)

@@ -238,32 +238,88 @@ Public Class JobsSifTests
     <Fact>
     Public Sub PartneriSavesTwoPartnersAndWarnsOfAMissingJib()
         Using f = Glavna()
+            Dim grad = Gradovi(f, "Sarajevo")("Sarajevo")
             classPartneri.QueuePartneri(1)
             Dim p = OtvoriSa(Of PartneriForm)(f, f.rpSIF, f.SIFPartneri)
-            For Each par In {({"K001", "Kupac d.o.o.", "4200000000001"}), ({"D001", "Dobavljac d.o.o.", "4200000000002"})}
+            For Each par In {({"K001", "Kupac d.o.o.", "4200000000001"}), ({"D001", "Dobavljac d.o.o.", "4200000000002"}), ({"K002", "Bez JIB-a", ""})}
                 Klik(p.btnNovi)
                 p.txtSifra.Text = par(0)
                 p.txtNaziv.Text = par(1)
                 p.txtJIB.Text = par(2)
-                p.LookUpGrad.EditValue = 1
+                p.LookUpGrad.EditValue = grad
                 p.txtAdresa.Text = "Titova 1"
                 p.txtZIP.Text = "71000"
-                Klik(p.btnPrintaj)
+                Assert.Equal(If(par(2) = "", 1, 0), ZatvoriPoruke(Sub() Klik(p.btnPrintaj)))
             Next
-            Klik(p.btnNovi)
-            p.txtSifra.Text = "K002"
-            p.txtNaziv.Text = "Bez JIB-a"
-            p.LookUpGrad.EditValue = 1
-            p.txtAdresa.Text = "Titova 2"
-            p.txtZIP.Text = "71000"
-            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(p.btnPrintaj)))
-            Klik(p.btnIzlaz)
             Sacekaj()
+            Klik(p.btnIzlaz)
         End Using
         classPartneri.QueuePartneri(1)
         Assert.Equal("Kupac d.o.o.", Polje(classPartneri.cachePartneri, "P_SIFRA", "K001", "P_NAZIV"))
         Assert.Equal("4200000000002", Polje(classPartneri.cachePartneri, "P_SIFRA", "D001", "P_JIB"))
         Assert.Null(Polje(classPartneri.cachePartneri, "P_SIFRA", "K002", "P_NAZIV"))
+    End Sub
+
+    ''' <summary>
+    ''' A country, a canton under it and the cities under the canton saved through 117 as a user does it: each level saved,
+    ''' its server id awaited and the screen opened anew (its first country and canton focused) for the next; the cities'
+    ''' ids by name, as the code list now holds them.
+    ''' </summary>
+    Private Shared Function Gradovi(ByVal f As MainForm, ByVal ParamArray imena As String()) As Dictionary(Of String, Integer)
+        classDrzaveKantoniOpcine.QueueDrzave(1) : classDrzaveKantoniOpcine.QueueKantoni(1) : classDrzaveKantoniOpcine.QueueGradovi(1)
+        Dim razina = Sub(novi As Func(Of DrzaveKantoniOpcineForm, Control), cache As Func(Of DataTable), nazivi As String())
+                         Dim d = OtvoriSa(Of DrzaveKantoniOpcineForm)(f, f.rpSIF, f.SIFOpcine)
+                         For Each ime In nazivi
+                             Klik(novi(d))
+                             d.txtG_GRADIME.Text = ime
+                             Klik(d.btnPrintaj)
+                         Next
+                         Assert.True(SacekajDok(Function() cache().Rows.Count > 0 AndAlso cache().Rows.Cast(Of DataRow)().All(Function(r) CInt(r(0)) > 0)))
+                         Klik(d.btnIzlaz)
+                     End Sub
+        razina(Function(d) d.btnNovaDrzava, Function() classDrzaveKantoniOpcine.cacheDrzave, {"FBiH"})
+        razina(Function(d) d.btnNoviKanton, Function() classDrzaveKantoniOpcine.cacheKantoni, {"Centar"})
+        razina(Function(d) d.btnNoviGrad, Function() classDrzaveKantoniOpcine.cacheGradovi, imena)
+        Return classDrzaveKantoniOpcine.cacheGradovi.Rows.Cast(Of DataRow)().ToDictionary(Function(r) CStr(r("G_GRADIME")), Function(r) CInt(r("GRAD_ID")))
+    End Function
+
+    ' 117 then 110: the cities saved under a canton of a country (one without a name is warned and not saved) are what
+    ' the partner screen's city look-up offers; a partner takes one from it and is listed with the city, its canton and
+    ' its country, also after the code lists are read again from the server.
+    <Fact>
+    Public Sub OpcineSaveCitiesThatThePartnerScreenOffers()
+        Using f = Glavna()
+            Gradovi(f, "Sarajevo", "Mostar")
+            Dim d = OtvoriSa(Of DrzaveKantoniOpcineForm)(f, f.rpSIF, f.SIFOpcine)
+            Klik(d.btnNoviGrad)
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(d.btnPrintaj)))
+            Klik(d.btnIzlaz)
+            Assert.Equal("Centar", d.GViewKantoni.GetRowCellValue(0, "K_KANTON"))
+            Assert.Equal(2, d.GViewOpcine.RowCount)
+            Klik(d.btnIzlaz)
+            classPartneri.QueuePartneri(1)
+            Dim p = OtvoriSa(Of PartneriForm)(f, f.rpSIF, f.SIFPartneri)
+            Dim ponuda = CType(p.LookUpGrad.Properties.DataSource, DataTable).Rows.Cast(Of DataRow)().ToList()
+            Assert.Equal({"Mostar", "Sarajevo"}, ponuda.Select(Function(r) CStr(r("G_GRADIME"))).OrderBy(Function(x) x))
+            Klik(p.btnNovi)
+            p.txtSifra.Text = "K001"
+            p.txtNaziv.Text = "Kupac d.o.o."
+            p.txtJIB.Text = "4200000000001"
+            p.LookUpGrad.ItemIndex = ponuda.FindIndex(Function(r) CStr(r("G_GRADIME")) = "Mostar")
+            p.txtAdresa.Text = "Titova 1"
+            p.txtZIP.Text = "88000"
+            Klik(p.btnPrintaj)
+            Assert.Equal("Mostar", p.GView.GetRowCellValue(p.GView.LocateByValue(0, p.colP_SIFRA, "K001"), "G_GRADIME"))
+            ' The save's answer comes back to the screen (SnimiEnd): it stays open until then.
+            Sacekaj()
+            Klik(p.btnIzlaz)
+        End Using
+        classPartneri.QueuePartneri(1) : classDrzaveKantoniOpcine.QueueGradovi(1)
+        Assert.Equal("Centar", Polje(classPartneri.cachePartneri, "P_SIFRA", "K001", "K_KANTON"))
+        Assert.Equal("FBiH", Polje(classPartneri.cachePartneri, "P_SIFRA", "K001", "DrzavaIme"))
+        Using p As New classPartneri("K001")
+            Assert.Equal("Mostar", p.GradIme)
+        End Using
     End Sub
 
     <Fact>
