@@ -84,18 +84,19 @@ Public Class JobsSifTests
     <Fact>
     Public Sub ObracunskeJediniceSavesTwoUnitsAndWarnsOfAnEmptyName()
         Using f = Glavna()
+            Dim grad = Gradovi(f, "Sarajevo")("Sarajevo")
             classObrJed.QueueObrJed(1)
             Dim o = OtvoriSa(Of ObrJedForm)(f, f.rpSIF, f.SIFObracunskeJedinice)
             For Each par In {({"MP1", "Prodavnica 1"}), ({"VP1", "Veleprodaja"})}
                 Klik(o.btnNovi)
                 o.txtOJ_ID.Text = par(0)
                 o.txtOJ_NAZIV.Text = par(1)
-                o.LookUpGrad.EditValue = 1
+                o.LookUpGrad.EditValue = grad
                 Klik(o.btnPrintaj)
             Next
             Klik(o.btnNovi)
             o.txtOJ_ID.Text = "MP2"
-            o.LookUpGrad.EditValue = 1
+            o.LookUpGrad.EditValue = grad
             Assert.Equal(1, ZatvoriPoruke(Sub() Klik(o.btnPrintaj)))
             Klik(o.btnIzlaz)
             Assert.Equal(2, o.GView.RowCount)
@@ -104,6 +105,7 @@ Public Class JobsSifTests
         classObrJed.QueueObrJed(1)
         Assert.Equal("Prodavnica 1", Polje(classObrJed.cacheObrJed, "OJ_ID", "MP1", "OJ_NAZIV"))
         Assert.Equal("Veleprodaja", Polje(classObrJed.cacheObrJed, "OJ_ID", "VP1", "OJ_NAZIV"))
+        Assert.Equal("Sarajevo", Polje(classObrJed.cacheObrJed, "OJ_ID", "VP1", "G_GRADIME"))
         Assert.Null(Polje(classObrJed.cacheObrJed, "OJ_ID", "MP2", "OJ_NAZIV"))
     End Sub
 
