@@ -2,9 +2,7 @@
 ' family Gradovi) each with its canton's entity (K_ENTITET, which GKElektroKUFKIF reads from a city's row); the articles'
 ' barcodes that ArtikliBarKodoviForm saves in its own table (Snimi_BarKod, "ArtikalBarKodovi") kept in the table that
 ' Refresh_BarKode gives (tblArtikalBarKodovi), and removed by the barcode (Brisi_BarKod) or the article
-' (Brisi_Barkod_SviZaArtikal); the till's printers per article group (CloudRMServisi POS_SnimiGrupaPrint, the rows of
-' TouchPOSPomPrinteri's grid under the names POS_PomocniPrinteriGrupeLista_LINQ gives them) kept in the columns that
-' Refresh_SkladKasaPrint gives (family SkladKasaPrint), in place of those of the same warehouse and till.
+' (Brisi_Barkod_SviZaArtikal).
 
 Partial Public Class Store
 
@@ -31,30 +29,6 @@ Partial Public Class Store
                 Next
             Case "Brisi_BarKod" : ulaz("ART_BARKOD") = ulaz("barKodZaBrisanje")
             Case "Brisi_Barkod_SviZaArtikal" : ulaz("ART_SIFRA") = ulaz("zaSifru")
-            Case "POS_SnimiGrupaPrint"
-                SyncLock _lock
-                    Dim t = Kept(firma, "SkladKasaPrint", True).Tables(0)
-                    Dim poslano = CType(ulaz("xDT"), DataTable)
-                    For Each p As DataRow In poslano.Rows
-                        For Each r In t.Select("SKG_SKLADISTE = " & CInt(p("SKG_SKLADISTE")) & " AND SKG_KASA = " & CInt(p("SKG_KASA")))
-                            t.Rows.Remove(r)
-                        Next
-                    Next
-                    Dim id = NajveciId(t.DataSet)
-                    ' The grid's columns as POS_PomocniPrinteriGrupeLista_LINQ names them: the kept column of each.
-                    Dim kolone = {"SKG_SKLADISTE", "SKG_KASA", "SKG_GRUPA|AGP_ID", "SKG_POS1|POS1", "SKG_POS2|POS2", "SKG_KOPIJE1|KOPIJE1", "SKG_KOPIJE2|KOPIJE2", "SKG_KUHINJSKINACIN|KUHINJA"}
-                    For Each p As DataRow In poslano.Rows
-                        Dim n = t.NewRow()
-                        id += 1 : n("SKG_ID") = id
-                        For Each k In kolone.Select(Function(x) x.Split("|"c))
-                            Dim v = p(k.Last())
-                            If Convert.ToString(v).Trim() <> "" Then n(k(0)) = v
-                        Next
-                        t.Rows.Add(n)
-                    Next
-                    t.AcceptChanges()
-                    Return Odgovor(op, New Dictionary(Of String, Object) From {{"SMessgae", ""}, {"odgovor", id}})
-                End SyncLock
         End Select
         Return Nothing
     End Function
