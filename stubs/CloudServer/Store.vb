@@ -24,6 +24,7 @@ Partial Public Class Store
         {"VrstaNaloga", "VrsteNaloga"}, {"Drzava", "Drzave"}, {"NacinPlacanja", "NaciniPlacanja"}, {"ArtikliGrupe", "GrupeArtikala"},
         {"Politike", "DownloadPolitike"}, {"Politike_New_DT", "DownloadPolitike"}, {"GrupuKarticu", "GrupeKartica"},
         {"BonitetniPeriod", "BonitetnePeriode"}, {"Ugovori_Prostori", "Ugovori_Poslovni"},
+        {"Kanton", "Kantoni"}, {"Grad", "Gradovi"}, {"BarKod", "BarKode"}, {"Barkod_SviZaArtikal", "BarKode"}, {"SkladAkcija", "SkladAkcije"},
         {"NormeMat", "NormeMaterijal"}, {"NormeMas", "NormeMasine"}, {"ShemuKnjizenja", "Sheme"}}
 
     ' company -> family -> kept data
