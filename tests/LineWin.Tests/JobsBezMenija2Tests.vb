@@ -109,32 +109,37 @@ Public Class JobsBezMenija2Tests
         End Using
     End Sub
 
-    ' The travel orders and the vehicle orders (AL page): two saved, the list's print of the focused one (ALPutniNaloziReport,
+    ' The travel orders and the vehicle orders (AL page): two saved, each with the number the screen offers (the second
+    ' one after the first, "0001/" and "0002/" with the year), the list's print of the focused one (ALPutniNaloziReport,
     ' ALPutniVozilaReport) shows its own driver and place, not the other's.
     <Fact>
     Public Sub TravelAndVehicleOrdersPrintTheFocusedOrder()
         Using f As New MainForm
+            Dim brojevi As New List(Of String)
             Dim n = JobsFUPlaTests.Pokreni(Of PutniNaloziForm)(f, f.rpALATI, f.ALPutniNalozi)
-            For Each par In {({"0001/2026", "Markovic", "Sarajevo"}), ({"0002/2026", "Anic", "Mostar"})}
+            For Each par In {({"Markovic", "Sarajevo"}), ({"Anic", "Mostar"})}
                 Klik(n.btnNovi)
-                n.txtPN_BROJ.Text = par(0) : n.txtPN_VOZAC.Text = par(1) : n.txtPN_UMJESTO.Text = par(2)
+                brojevi.Add(n.txtPN_BROJ.Text)
+                n.txtPN_VOZAC.Text = par(0) : n.txtPN_UMJESTO.Text = par(1)
                 Assert.True(n.Snimi())
             Next
             n.Close()
             n = JobsFUPlaTests.Pokreni(Of PutniNaloziForm)(f, f.rpALATI, f.ALPutniNalozi)
-            n.GView.FocusedRowHandle = n.GView.LocateByValue(0, n.colPN_BROJ, "0002/2026")
+            n.GView.FocusedRowHandle = n.GView.LocateByValue(0, n.colPN_BROJ, brojevi(1))
             Dim tekst = TekstPregleda(Sub() Klik(n.btnPrintaj))
             Assert.Contains("Anic", tekst) : Assert.Contains("Mostar", tekst) : Assert.DoesNotContain("Markovic", tekst)
             n.Close()
             Dim v = JobsFUPlaTests.Pokreni(Of PutniVozilaForm)(f, f.rpALATI, f.ALPutniVozila)
-            For Each par In {({"0001/2026", "Markovic", "Zenica"}), ({"0002/2026", "Anic", "Split"})}
+            For Each par In {({"Markovic", "Zenica"}), ({"Anic", "Split"})}
                 Klik(v.btnNovi)
-                v.txtPV_BROJ.Text = par(0) : v.txtPV_VOZAC.Text = par(1) : v.txtPV_RELACIJA.Text = par(2)
+                brojevi.Add(v.txtPV_BROJ.Text)
+                v.txtPV_VOZAC.Text = par(0) : v.txtPV_RELACIJA.Text = par(1)
                 Assert.True(v.Snimi())
             Next
+            Assert.Equal({"0001/", "0002/", "0001/", "0002/"}.Select(Function(b) b & Year(Now)), brojevi)
             v.Close()
             v = JobsFUPlaTests.Pokreni(Of PutniVozilaForm)(f, f.rpALATI, f.ALPutniVozila)
-            v.GView.FocusedRowHandle = v.GView.LocateByValue(0, v.colPV_BROJ, "0001/2026")
+            v.GView.FocusedRowHandle = v.GView.LocateByValue(0, v.colPV_BROJ, brojevi(2))
             tekst = TekstPregleda(Sub() Klik(v.btnPrintaj))
             Assert.Contains("Markovic", tekst) : Assert.Contains("Zenica", tekst) : Assert.DoesNotContain("Anic", tekst)
             v.Close()

@@ -112,7 +112,7 @@ Public Class JobsLicenca3Tests
                                Assert.True(JobsProizvodnjaTests.Ucitan(p))
                                Assert.True(Prikazano(p.txtCode128))
                                ZatvoriPoruke(Sub() Klik(p.btnNovoZaglavlje))
-                               p.txtBroj.Text = "1" : p.txtNaslov.Text = "Popis po Code128"
+                               p.txtNaslov.Text = "Popis po Code128"
                                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(p.btnSnimiZag)))
                                Assert.True(SacekajDok(Function() p.GVZag.RowCount = 1 AndAlso CInt(p.GVZag.GetFocusedRowCellValue(p.colPZ_ID)) > 0))
                                For Each s In {({"0138712345678901", 2D}), ({"0138", 3D})}

@@ -287,7 +287,7 @@ Public Class JobsPodforme3Tests
             GetType(JobsProizvodnjaTests).GetMethod("Ucitana", BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, {p})
             Assert.True(JobsProizvodnjaTests.Ucitan(p))
             ZatvoriPoruke(Sub() Klik(p.btnNovoZaglavlje))
-            p.txtBroj.Text = "1" : p.txtNaslov.Text = "Popis iz CSV"
+            p.txtNaslov.Text = "Popis iz CSV"
             Assert.Equal(0, ZatvoriPoruke(Sub() Klik(p.btnSnimiZag)))
             Assert.True(SacekajDok(Function() p.GVZag.RowCount = 1 AndAlso CInt(p.GVZag.GetFocusedRowCellValue(p.colPZ_ID)) > 0))
             GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(p.btnImportCSV, New Object() {Nothing})

@@ -178,7 +178,6 @@ Public Class JobsProizvodnjaTests
             Ucitana(p)
             Assert.True(Ucitan(p))
             ZatvoriPoruke(Sub() Klik(p.btnNovoZaglavlje))
-            p.txtBroj.Text = "1"
             Assert.Equal(1, ZatvoriPoruke(Sub() Klik(p.btnSnimiZag)))
             p.txtNaslov.Text = "Popis za proizvodnju"
             Assert.Equal(0, ZatvoriPoruke(Sub() Klik(p.btnSnimiZag)))
@@ -216,7 +215,6 @@ Public Class JobsProizvodnjaTests
             Ucitana(r)
             Assert.True(Ucitan(r))
             ZatvoriPoruke(Sub() Klik(r.btnNovoZaglavlje))
-            r.txtBroj.Text = "1"
             ' The list the new header joins, once a reload the screen started meanwhile has ended.
             Assert.True(Ucitan(r))
             Assert.Equal(0, ZatvoriPoruke(Sub() Klik(r.btnSnimiZag)))

@@ -179,26 +179,26 @@ Public Class JobsServisTests
     End Sub
 
     ' A construction offer (BUILD page) in the production warehouse the tree opens on: one without a partner is refused
-    ' with a warning; two with partner and name save; a new screen's reload lists both with their partners.
+    ' with a warning; two with partner and name save, each with the number the screen offers (the second one after the
+    ' first); a new screen's reload lists both with their partners.
     <Fact>
     Public Sub BuildPonudeSavesTwoOffersAndWarnsOfAMissingPartner()
         Using f = Glavna()
             Dim p = Pokreni(Of BuildPonudeForm)(f, f.rpBuild, f.buildPonude)
             Assert.Equal(3, CInt(p.TLV.FocusedNode.GetValue(p.tlvSKL_KONTO)))
-            For Each par In {({"1/26", "Stambena zgrada A", "K1"}), ({"2/26", "Poslovni objekt B", "K2"}), ({"3/26", "Garaza", ""})}
+            For Each par In {({"Stambena zgrada A", "K1"}), ({"Poslovni objekt B", "K2"}), ({"Garaza", ""})}
                 Klik(p.btnNovoZaglavlje)
                 Assert.True(p.pnlZag.Visible)
-                If p.txtBroj.Text = "" Then p.txtBroj.Text = par(0)
-                p.txtNaziv.Text = par(1)
-                Assert.True(Upisi(p.txtPartner, par(2)))
-                Assert.Equal(If(par(2) = "", 1, 0), ZatvoriPoruke(Sub() Klik(p.btnSnimiZag)))
-                If par(2) = "" Then Klik(p.btnOtkaziZag)
+                p.txtNaziv.Text = par(0)
+                Assert.True(Upisi(p.txtPartner, par(1)))
+                Assert.Equal(If(par(1) = "", 1, 0), ZatvoriPoruke(Sub() Klik(p.btnSnimiZag)))
+                If par(1) = "" Then Klik(p.btnOtkaziZag)
             Next
             Assert.Equal(2, p.GVZag.RowCount)
             p.Close()
             p = Pokreni(Of BuildPonudeForm)(f, f.rpBuild, f.buildPonude)
             Dim ponude = Redovi(p.GVZag)
-            Assert.Equal({"Poslovni objekt B", "Stambena zgrada A"}, ponude.Select(Function(r) CStr(r("PON_NAZIV"))).OrderBy(Function(x) x))
+            Assert.Equal({"000001|Stambena zgrada A", "000002|Poslovni objekt B"}, ponude.Select(Function(r) CStr(r("PON_BROJ")) & "|" & CStr(r("PON_NAZIV"))).OrderBy(Function(x) x))
             Assert.Equal("K2", CStr(ponude.Single(Function(r) CStr(r("PON_NAZIV")) = "Poslovni objekt B")("PON_PARTNER")))
             Assert.Equal(2, ponude.Select(Function(r) CInt(r("PON_ID"))).Distinct().Count())
             p.Close()
