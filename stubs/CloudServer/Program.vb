@@ -1,6 +1,7 @@
 ' Stand-in cloud server: one console program that serves every contract of LineWin on
 ' http://127.0.0.1:PORT/ (any path, so every address that Get_BL_Service_URI and GetManagementURI
 ' build reaches it). Start: mono CloudServer.exe [--port 8733] [--seed FOLDER] [--users FILE]
+' It keeps its store across starts in Store.PodaciFolder (Trajno.vb).
 Imports System.IO
 Imports System.Net
 Imports System.Reflection
@@ -18,9 +19,9 @@ Public Module Program
                 Case "--users" : users = args(i + 1)
             End Select
         Next
-        Dim server As New Server(port, seed, users)
+        Dim server As New Server(port, seed, users, Store.PodaciFolder)
         server.Start()
-        Console.WriteLine("CloudServer: " & server.OperationCount & " operations on http://127.0.0.1:" & port & "/")
+        Console.WriteLine("CloudServer: " & server.OperationCount & " operations on http://127.0.0.1:" & port & "/, data kept in " & Store.PodaciFolder)
         Threading.Thread.Sleep(Threading.Timeout.Infinite)
     End Sub
 
@@ -33,7 +34,8 @@ Public Class Server
     Private ReadOnly _store As Store
     Private ReadOnly _signIn As SignIn
 
-    Public Sub New(port As Integer, seed As String, users As String)
+    ''' <param name="podaci">the folder the store is kept in across starts (Trajno.vb); Nothing keeps nothing, as the tests' servers</param>
+    Public Sub New(port As Integer, seed As String, users As String, Optional podaci As String = Nothing)
         Dim program = GetType(LineWin.colDogadjaji).Assembly
         Dim pomocne = program.GetType("LineWin.modPomocneFunkcije")
         Dim kripto = Function(ime As String) pomocne?.GetMethod(ime, BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic)
@@ -42,6 +44,7 @@ Public Class Server
         ' The schemas of the code lists, which the real server gives even with nothing stored.
         _store.Seed(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "seed"))
         If seed IsNot Nothing Then _store.Seed(seed)
+        If podaci IsNot Nothing Then _store.Trajno(podaci)
         _signIn = New SignIn(users, kripto("EncryptString"), kripto("DecryptString"))
         ' Every company of the users file has its record (Refresh_MojaFirma) from the start, as the real server holds one.
         _signIn.ZapisiFirme(_store)
@@ -85,6 +88,7 @@ Public Class Server
             If op Is Nothing Then Throw New InvalidOperationException("No contract of the program has the action " & z.Action)
             Dim ulaz = ProcitajUlaz(op, z)
             Dim izlaz = If(_signIn.Obradi(op, ulaz), _store.Obradi(op, ulaz))
+            _store.Zapisi()
             Console.WriteLine(op.Contract & "." & op.Name)
             tijelo = Soap.Odgovor(op, envelopeNs, izlaz)
             ' A one-way operation is answered as WCF does, 202 without a body: given a SOAP body, Mono's client lost the
