@@ -68,27 +68,25 @@ Partial Public Class Store
     Public Sub Zapisi()
         If _trajno Is Nothing Then Return
         SyncLock _lock
-            For Each firma In _podaci
-                For Each p In firma.Value
-                    Dim kljuc = firma.Key & "|" & p.Key
+            Try
+                For Each p In _podaci.SelectMany(Function(f) f.Value.Select(Function(x) Tuple.Create(f.Key, x.Key, x.Value))).ToList()
+                    Dim kljuc = p.Item1 & "|" & p.Item2
                     Try
-                        Dim novi = Otisak(p.Value)
+                        Dim novi = Otisak(p.Item3)
                         Dim prije As Long
                         If _otisci.TryGetValue(kljuc, prije) AndAlso prije = novi Then Continue For
-                        Dim fajl = Path.Combine(_trajno, firma.Key, p.Key & ".xml")
+                        Dim fajl = Path.Combine(_trajno, p.Item1, p.Item2 & ".xml")
                         Directory.CreateDirectory(Path.GetDirectoryName(fajl))
                         ' Written beside it first, then put in its place: a server stopped while writing leaves the last whole file.
-                        p.Value.WriteXml(fajl & ".tmp", XmlWriteMode.WriteSchema)
+                        p.Item3.WriteXml(fajl & ".tmp", XmlWriteMode.WriteSchema)
                         If File.Exists(fajl) Then File.Replace(fajl & ".tmp", fajl, Nothing) Else File.Move(fajl & ".tmp", fajl)
                         _otisci(kljuc) = novi
                     Catch ex As Exception
                         If _nezapisano.Add(kljuc) Then Console.Error.WriteLine("CloudServer: " & kljuc & " was not written to " & _trajno & ": " & ex.Message)
                     End Try
                 Next
-            Next
-            ' A document of no company is not kept (its folder would read as a company's).
-            Dim fajlDokumenta = Function(kljuc As String) Path.Combine(_trajno, kljuc.Substring(0, kljuc.IndexOf("|"c)), "Dokumenti", Uri.EscapeDataString(kljuc.Substring(kljuc.IndexOf("|"c) + 1)))
-            Try
+                ' A document of no company is not kept (its folder would read as a company's).
+                Dim fajlDokumenta = Function(kljuc As String) Path.Combine(_trajno, kljuc.Substring(0, kljuc.IndexOf("|"c)), "Dokumenti", Uri.EscapeDataString(kljuc.Substring(kljuc.IndexOf("|"c) + 1)))
                 For Each d In _dokumenti.Where(Function(x) Not x.Key.StartsWith("|") AndAlso (Not _zapisaniDokumenti.ContainsKey(x.Key) OrElse _zapisaniDokumenti(x.Key) IsNot x.Value)).ToList()
                     Directory.CreateDirectory(Path.GetDirectoryName(fajlDokumenta(d.Key)))
                     File.WriteAllBytes(fajlDokumenta(d.Key), If(d.Value, New Byte() {}))
@@ -99,7 +97,8 @@ Partial Public Class Store
                     _zapisaniDokumenti.Remove(k)
                 Next
             Catch ex As Exception
-                Console.Error.WriteLine("CloudServer: the documents were not written to " & _trajno & ": " & ex.Message)
+                ' The operation's answer stands; what is left unwritten is written after a later operation.
+                Console.Error.WriteLine("CloudServer: the data folder " & _trajno & " was not written: " & ex.Message)
             End Try
         End SyncLock
     End Sub
