@@ -410,22 +410,22 @@ Public Class JobsSifTests
     Public Sub PutniNaloziSavesTwoOrdersAndWarnsOfAMissingDriver()
         Using f = Glavna()
             Dim p = OtvoriSa(Of PutniNaloziForm)(f, f.rpALATI, f.ALPutniNalozi)
-            For Each par In {({"0001/2026", "Marko Markovic", "Sarajevo"}), ({"0002/2026", "Ana Anic", "Mostar"})}
+            Dim brojevi As New List(Of String)
+            For Each par In {({"Marko Markovic", "Sarajevo"}), ({"Ana Anic", "Mostar"})}
                 Klik(p.btnNovi)
-                p.txtPN_BROJ.Text = par(0)
-                p.txtPN_VOZAC.Text = par(1)
-                p.txtPN_UMJESTO.Text = par(2)
+                brojevi.Add(p.txtPN_BROJ.Text)
+                p.txtPN_VOZAC.Text = par(0)
+                p.txtPN_UMJESTO.Text = par(1)
                 Assert.True(p.Snimi())
             Next
             Klik(p.btnNovi)
-            p.txtPN_BROJ.Text = "0003/2026"
             Dim ok As Boolean = True
             Assert.Equal(1, ZatvoriPoruke(Sub() ok = p.Snimi()))
             Assert.False(ok)
             Klik(p.btnIzlaz)
             Dim ponovo = OtvoriSa(Of PutniNaloziForm)(f, f.rpALATI, f.ALPutniNalozi)
             Assert.Equal(2, ponovo.GView.RowCount)
-            Assert.Equal("Mostar", Polje(CType(ponovo.GControl.DataSource, DataTable), "PN_BROJ", "0002/2026", "PN_UMJESTO"))
+            Assert.Equal("Mostar", Polje(CType(ponovo.GControl.DataSource, DataTable), "PN_BROJ", brojevi(1), "PN_UMJESTO"))
         End Using
     End Sub
 
@@ -433,22 +433,22 @@ Public Class JobsSifTests
     Public Sub PutniVozilaSavesTwoOrdersAndWarnsOfAMissingDriver()
         Using f = Glavna()
             Dim p = OtvoriSa(Of PutniVozilaForm)(f, f.rpALATI, f.ALPutniVozila)
-            For Each par In {({"0001/2026", "Marko Markovic", "Sarajevo - Zenica"}), ({"0002/2026", "Ana Anic", "Mostar - Split"})}
+            Dim brojevi As New List(Of String)
+            For Each par In {({"Marko Markovic", "Sarajevo - Zenica"}), ({"Ana Anic", "Mostar - Split"})}
                 Klik(p.btnNovi)
-                p.txtPV_BROJ.Text = par(0)
-                p.txtPV_VOZAC.Text = par(1)
-                p.txtPV_RELACIJA.Text = par(2)
+                brojevi.Add(p.txtPV_BROJ.Text)
+                p.txtPV_VOZAC.Text = par(0)
+                p.txtPV_RELACIJA.Text = par(1)
                 Assert.True(p.Snimi())
             Next
             Klik(p.btnNovi)
-            p.txtPV_BROJ.Text = "0003/2026"
             Dim ok As Boolean = True
             Assert.Equal(1, ZatvoriPoruke(Sub() ok = p.Snimi()))
             Assert.False(ok)
             Klik(p.btnIzlaz)
             Dim ponovo = OtvoriSa(Of PutniVozilaForm)(f, f.rpALATI, f.ALPutniVozila)
             Assert.Equal(2, ponovo.GView.RowCount)
-            Assert.Equal("Mostar - Split", Polje(CType(ponovo.GControl.DataSource, DataTable), "PV_BROJ", "0002/2026", "PV_RELACIJA"))
+            Assert.Equal("Mostar - Split", Polje(CType(ponovo.GControl.DataSource, DataTable), "PV_BROJ", brojevi(1), "PV_RELACIJA"))
         End Using
     End Sub
 
@@ -483,21 +483,21 @@ Public Class JobsSifTests
     Public Sub PutniTeretniSavesTwoOrdersAndWarnsOfAMissingDriver()
         Using f = Glavna()
             Dim p = OtvoriSa(Of PutniVozilaTeretniForm)(f, f.rpALATI, f.ALPutniTeretni)
-            For Each par In {({"0001/2026", "Marko Markovic", "Sarajevo - Ploce"}), ({"0002/2026", "Ana Anic", "Tuzla - Beograd"})}
+            Dim brojevi As New List(Of String)
+            For Each par In {({"Marko Markovic", "Sarajevo - Ploce"}), ({"Ana Anic", "Tuzla - Beograd"})}
                 Klik(p.btnNovi)
-                p.txtPV_BROJ.Text = par(0)
-                p.txtPV_VOZAC.Text = par(1)
-                p.txtPV_RELACIJA.Text = par(2)
+                brojevi.Add(p.txtPV_BROJ.Text)
+                p.txtPV_VOZAC.Text = par(0)
+                p.txtPV_RELACIJA.Text = par(1)
                 Klik(p.btnIzmjeni)
             Next
             Klik(p.btnNovi)
-            p.txtPV_BROJ.Text = "0003/2026"
             Assert.Equal(1, ZatvoriPoruke(Sub() Klik(p.btnIzmjeni)))
             Klik(p.btnIzlaz)
             Klik(p.btnIzlaz)
             Dim ponovo = OtvoriSa(Of PutniVozilaTeretniForm)(f, f.rpALATI, f.ALPutniTeretni)
             Assert.Equal(2, ponovo.GView.RowCount)
-            Assert.Equal("Tuzla - Beograd", Polje(CType(ponovo.GControl.DataSource, DataTable), "PV_BROJ", "0002/2026", "PV_RELACIJA"))
+            Assert.Equal("Tuzla - Beograd", Polje(CType(ponovo.GControl.DataSource, DataTable), "PV_BROJ", brojevi(1), "PV_RELACIJA"))
         End Using
     End Sub
 
@@ -505,21 +505,21 @@ Public Class JobsSifTests
     Public Sub PutniInoSavesTwoOrdersAndWarnsOfAMissingTraveller()
         Using f = Glavna()
             Dim p = OtvoriSa(Of PutniInoForm)(f, f.rpALATI, f.ALPutniIno)
-            For Each par In {({"0001/2026", "Marko Markovic", "Bec"}), ({"0002/2026", "Ana Anic", "Minhen"})}
+            Dim brojevi As New List(Of String)
+            For Each par In {({"Marko Markovic", "Bec"}), ({"Ana Anic", "Minhen"})}
                 Klik(p.btnNovi)
-                p.txtPI_BROJ.Text = par(0)
-                p.txtPI_GOSP.Text = par(1)
-                p.txtPI_PRAVAC.Text = par(2)
+                brojevi.Add(p.txtPI_BROJ.Text)
+                p.txtPI_GOSP.Text = par(0)
+                p.txtPI_PRAVAC.Text = par(1)
                 Klik(p.btnPrintaj)
             Next
             Klik(p.btnNovi)
-            p.txtPI_BROJ.Text = "0003/2026"
             Assert.Equal(1, ZatvoriPoruke(Sub() Klik(p.btnPrintaj)))
             Klik(p.btnIzlaz)
             Klik(p.btnIzlaz)
             Dim ponovo = OtvoriSa(Of PutniInoForm)(f, f.rpALATI, f.ALPutniIno)
             Assert.Equal(2, ponovo.GView.RowCount)
-            Assert.Equal("Minhen", Polje(CType(ponovo.GControl.DataSource, DataTable), "PI_BROJ", "0002/2026", "PI_PRAVAC"))
+            Assert.Equal("Minhen", Polje(CType(ponovo.GControl.DataSource, DataTable), "PI_BROJ", brojevi(1), "PI_PRAVAC"))
         End Using
     End Sub
 
