@@ -1,10 +1,484 @@
-' Stand-in cloud server: the calculations', transfers', inventories' and prices' reports, checks and actions.
-
+' Stand-in cloud server: the calculations', transfers', inventories' and prices' reports, checks and actions, worked out
+' from the goods documents kept in Roba.vb (family "Robno", tblRMZag / tblRMSta), the price list (SkladCijene_Stream),
+' the articles (Artikli), the auxiliary documents (PomDok) and the policies (DownloadPolitike).
+' Prints and lists: an inventory's print (Report_Inventura: its kept lines, as the inventory screen saved them, with the
+' article's name, unit and group, numbered in the sort sent; only the lines named when some are), the years of the goods
+' documents of a kind (PopulateCBOGodinaSamoGodine) and of the auxiliary documents (PomDok_CBOGodina), the policies' names
+' (Politike_Print_CBONaziv) and the invoice lines sold under a policy of that name in the period (Politike_Print: its name
+' in the line's discount description), the revaluation's articles (Revalorizacija_PopulateGrid).
+' Checks: a calculation's number or supplier invoice already kept (DaLiKalkulacijaOveFaktureVecPostoji).
+' Actions: the price list's activation by stock and turnover (Cjenovnik_Aktiviraj_VratiKoImaNaStanju, Cjenovnik_DeAktiviraj_*,
+' Oboji_*, OsvjeziStatusAktivno, VratiArtikalCjenovniku, SkladCijene_Servis_*), the articles' deactivation by till PLU
+' (Artikli_DeaktiviranSelektirane), expired policies removed (Politike_ObrsiSveIstekle), a document's lines turned over or
+' made from the stock (Ostali_ZamjeniUlazIzlaz, Ostali_OdLagera), a levelling copied to other warehouses (Nivelacija_Copy),
+' two calculations joined (Zaduge_SpajanjeDvijeKalkulacije), an inventory's lines from the book stock or a CSV
+' (Inventure_DodavanjeKnjigovodstvenihSifri, Inventure_ImportCSV), a revaluation's lines (Revalorizacija) and a transfer's
+' lines from the issuing warehouse's stock, a calculation or an inventory's shortages (Prijenosnice_*).
 Partial Public Class Store
 
     ''' <summary>The answer of an operation of this part, or Nothing for any other operation.</summary>
     Private Function Robno2(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        If Not {"Report_Inventura", "PopulateCBOGodinaSamoGodine", "PomDok_CBOGodina", "DaLiKalkulacijaOveFaktureVecPostoji", "Politike_Print_CBONaziv",
+                 "Politike_Print", "Politike_ObrsiSveIstekle", "Oboji_BezPrometa", "Oboji_BezStanja", "Cjenovnik_Aktiviraj_VratiKoImaNaStanju",
+                 "Cjenovnik_DeAktiviraj_BezPrometa", "Cjenovnik_DeAktiviraj_BezStanja", "OsvjeziStatusAktivno", "Artikli_DeaktiviranSelektirane",
+                 "VratiArtikalCjenovniku", "SkladCijene_Servis_KopirajCijene", "SkladCijene_Servis_Marza", "SkladCijene_Servis_MinMarza",
+                 "SkladCijene_Servis_AktivirajDeaktiviraj", "Ostali_ZamjeniUlazIzlaz", "Ostali_OdLagera", "Nivelacija_Copy", "Zaduge_SpajanjeDvijeKalkulacije",
+                 "Inventure_ImportCSV", "Inventure_DodavanjeKnjigovodstvenihSifri", "Revalorizacija_PopulateGrid", "Revalorizacija",
+                 "Prijenosnice_PopulateInventureZaServis", "PomocniDokumenti_PopulateZaCjenovnikServis", "Prijenosnice_PraznjenjePolaznogSkladista",
+                 "Prijenosnice_PravljenjeOdKalkulacije", "Prijenosnice_PravljenjeOdInventure"}.Contains(op.Name) Then Return Nothing
+        Dim s = Function(o As Object) Convert.ToString(o)
+        Dim v = Function(k As String) As Object
+                    Dim x As Object = Nothing
+                    ulaz.TryGetValue(k, x)
+                    Return x
+                End Function
+        Dim gotovo = Function(odgovor As String) New Dictionary(Of String, Object) From {{"", odgovor}}
+        SyncLock _lock
+            Dim robno = Kept(firma, "Robno", True)
+            Dim zag = RobnaTabela(robno, "tblRMZag"), sta = RobnaTabela(robno, "tblRMSta")
+            Dim zaglavlje = Function(id As Object) zag.Rows.Cast(Of DataRow)().FirstOrDefault(Function(z) s(z("RMZ_ID")) = s(id))
+            Dim stavke = Function(id As Object) sta.Rows.Cast(Of DataRow)().Where(Function(x) s(x("RMZ_ID")) = s(id)).OrderBy(Function(x) CInt(x("RMS_ID"))).ToList()
+            Dim cijene = Redovi(Kept(firma, "SkladCijene_Stream", False))
+            Select Case op.Name
+                Case "Report_Inventura"
+                    Return New Dictionary(Of String, Object) From {{"", IspisInventure(firma, robno, CInt(v("ZagID")), v("xSort"), TryCast(v("DS_Stavke"), DataSet))}, {"sMessage", ""}}
+                Case "PopulateCBOGodinaSamoGodine", "PomDok_CBOGodina"
+                    ' The years of the kept goods headers of the kind, or of the auxiliary documents' headers (DD the year, Naziv shown).
+                    Dim datumi = If(op.Name = "PomDok_CBOGodina", Redovi(Kept(firma, "PomDok", False)).Select(Function(z) z("PZ_DATDOK")),
+                                    zag.Rows.Cast(Of DataRow)().Where(Function(z) s(z("RMZ_VD")) = s(v("VD"))).Select(Function(z) z("RMZ_DATDOK")))
+                    Dim t As New DataTable("Godine")
+                    t.Columns.Add("DD") : t.Columns.Add("Naziv")
+                    For Each godina In datumi.Where(Function(d) Not IsDBNull(d)).Select(Function(d) CDate(d).Year).Distinct().OrderByDescending(Function(x) x)
+                        t.Rows.Add(CStr(godina), CStr(godina))
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", Paket(t)}}
+                Case "DaLiKalkulacijaOveFaktureVecPostoji"
+                    ' Another calculation of the warehouse, kind and year: of that number (-1), else of that supplier's invoice (how many).
+                    Dim iste = zag.Rows.Cast(Of DataRow)().Where(Function(z) s(z("RMZ_ID")) <> s(v("idZagZbogModify")) AndAlso s(z("RMZ_SKLADISTE")) = s(v("Skladiste")) AndAlso s(z("RMZ_VD")) = s(v("VD")) AndAlso
+                                                                       Not IsDBNull(z("RMZ_DATDOK")) AndAlso CDate(z("RMZ_DATDOK")).Year = CInt(v("godinaDokumenta"))).ToList()
+                    If s(v("brojKalk")) <> "" AndAlso iste.Any(Function(z) s(z("RMZ_DOK")) = s(v("brojKalk"))) Then Return New Dictionary(Of String, Object) From {{"", -1S}}
+                    Return New Dictionary(Of String, Object) From {{"", CShort(iste.Where(Function(z) s(v("brojFakture")) <> "" AndAlso s(z("RMZ_DOKPRATECI")) = s(v("brojFakture")) AndAlso s(z("RMZ_PARTNER")) = s(v("Dobavljac"))).Count())}}
+                Case "Politike_Print_CBONaziv"
+                    Dim t As New DataTable("Politike")
+                    t.Columns.Add("DM")
+                    For Each ime In Redovi(Kept(firma, "DownloadPolitike", False)).Select(Function(p) s(p("POL_NAZIV"))).Where(Function(x) x <> "").Distinct().OrderBy(Function(x) x)
+                        t.Rows.Add(ime)
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", Paket(t)}}
+                Case "Politike_Print"
+                    Return New Dictionary(Of String, Object) From {{"", IspisPolitike(firma, robno, CDate(v("OdDat")).Date, CDate(v("DoDat")).Date, s(v("Naziv")))}, {"sMessage", ""}}
+                Case "Politike_ObrsiSveIstekle"
+                    ' The policies whose validity ended before today.
+                    Dim pol = Kept(firma, "DownloadPolitike", False)
+                    If pol IsNot Nothing AndAlso pol.Tables.Count > 0 Then
+                        For Each p In Redovi(pol).Where(Function(x) Not IsDBNull(x("POL_VRIJEDIDO")) AndAlso CDate(x("POL_VRIJEDIDO")).Date < Date.Today)
+                            pol.Tables(0).Rows.Remove(p)
+                        Next
+                    End If
+                    Return gotovo("")
+                Case "Oboji_BezPrometa", "Oboji_BezStanja"
+                    ' The codes with turnover (any line) or with stock in the warehouse (0: all of them).
+                    Dim t As New DataTable("Artikli")
+                    t.Columns.Add("RMS_SIFRA")
+                    Dim linije = RobneLinije(zag, sta).Where(Function(l) CInt(v("Skladiste")) = 0 OrElse s(l.Item1("RMZ_SKLADISTE")) = s(v("Skladiste"))).ToList()
+                    For Each g In linije.GroupBy(Function(l) s(l.Item2("RMS_SIFRA"))).Where(Function(x) op.Name = "Oboji_BezPrometa" OrElse x.Sum(Function(l) Kolicina(l.Item2)) <> 0D)
+                        t.Rows.Add(g.Key)
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", Paket(t)}}
+                Case "Cjenovnik_Aktiviraj_VratiKoImaNaStanju", "Cjenovnik_DeAktiviraj_BezPrometa", "Cjenovnik_DeAktiviraj_BezStanja"
+                    ' Every price with stock made active; the warehouse's prices without turnover (no line) or without stock made inactive.
+                    Dim linije = RobneLinije(zag, sta)
+                    Dim stanje = Function(c As DataRow) linije.Where(Function(l) s(l.Item1("RMZ_SKLADISTE")) = s(c("SKC_SKLADISTE")) AndAlso s(l.Item2("RMS_SIFRA")) = s(c("SKC_SIFRA"))).ToList()
+                    For Each c In cijene
+                        Dim svoje = stanje(c)
+                        Select Case op.Name
+                            Case "Cjenovnik_Aktiviraj_VratiKoImaNaStanju" : If svoje.Sum(Function(l) Kolicina(l.Item2)) <> 0D Then c("SKC_AKTIVNO") = True
+                            Case "Cjenovnik_DeAktiviraj_BezPrometa" : If s(c("SKC_SKLADISTE")) = s(v("SkladID")) AndAlso svoje.Count = 0 Then c("SKC_AKTIVNO") = False
+                            Case Else : If s(c("SKC_SKLADISTE")) = s(v("SkladID")) AndAlso svoje.Sum(Function(l) Kolicina(l.Item2)) = 0D Then c("SKC_AKTIVNO") = False
+                        End Select
+                    Next
+                    Return If(op.Name.EndsWith("NaStanju"), New Dictionary(Of String, Object) From {{"", Paket(New DataTable("ZaAktivaciju"))}}, gotovo(""))
+                Case "OsvjeziStatusAktivno"
+                    ' The article's prices in the warehouse (0: every warehouse) made active or not.
+                    For Each c In cijene.Where(Function(x) s(x("SKC_SIFRA")) = s(v("Artikal")) AndAlso (CInt(v("Skladiste")) = 0 OrElse s(x("SKC_SKLADISTE")) = s(v("Skladiste"))))
+                        c("SKC_AKTIVNO") = CBool(v("isAktivno"))
+                    Next
+                    Return gotovo("")
+                Case "Artikli_DeaktiviranSelektirane"
+                    Dim plu = s(v("NizPLUs")).Split(","c).Select(Function(x) x.Trim()).Where(Function(x) x <> "").ToList()
+                    For Each a In Redovi(Kept(firma, "Artikli", False)).Where(Function(x) plu.Contains(s(x("ART_POS_PLUKASE"))))
+                        a("ART_AKTIVNO") = If(a.Table.Columns("ART_AKTIVNO").DataType Is GetType(Boolean), CObj(False), "false")
+                    Next
+                    Return gotovo("")
+                Case "VratiArtikalCjenovniku"
+                    ' Each row's article back into its warehouse's price list (or the one sent), active.
+                    Dim ds = Kept(firma, "SkladCijene_Stream", True)
+                    For Each r As DataRow In CType(v("DS"), DataSet).Tables(0).Rows
+                        Dim sklad = If(CInt(v("NaPraznoSkladiste")) <> 0, v("NaPraznoSkladiste"), r("SKC_SKLADISTE"))
+                        Dim c = Redovi(ds).FirstOrDefault(Function(x) s(x("SKC_SKLADISTE")) = s(sklad) AndAlso s(x("SKC_SIFRA")) = s(r("SKC_SIFRA")))
+                        If c Is Nothing Then
+                            c = ds.Tables(0).NewRow()
+                            c("SKC_SKLADISTE") = sklad : c("SKC_SIFRA") = r("SKC_SIFRA")
+                            If r.Table.Columns.Contains("SKC_VS") AndAlso ds.Tables(0).Columns.Contains("SKC_VS") Then c("SKC_VS") = r("SKC_VS")
+                            ds.Tables(0).Rows.Add(c)
+                        End If
+                        c("SKC_AKTIVNO") = True
+                    Next
+                    Return gotovo("")
+                Case "SkladCijene_Servis_KopirajCijene", "SkladCijene_Servis_Marza", "SkladCijene_Servis_MinMarza", "SkladCijene_Servis_AktivirajDeaktiviraj"
+                    Return Odgovor(op, New Dictionary(Of String, Object) From {{"SMessgae", ""}, {"odgovor", ServisCijena(firma, op.Name.Substring(19), CType(v("xDT"), DataTable))}})
+                Case "Ostali_ZamjeniUlazIzlaz"
+                    ' Each line's quantity and values in become its quantity and values out, and back.
+                    For Each r In stavke(v("ZagID"))
+                        For Each k In {"", "NV", "MARZAV", "VPV", "POREZV", "MPV"}
+                            Dim u = r("RMS_ULAZ" & k)
+                            r("RMS_ULAZ" & k) = r("RMS_IZLAZ" & k) : r("RMS_IZLAZ" & k) = u
+                        Next
+                    Next
+                    Return gotovo("")
+                Case "Ostali_OdLagera"
+                    ' A line (code and quantity in) for each article with stock in the warehouse up to the day.
+                    Dim dan = CDate(v("Datum")).Date
+                    For Each g In RobneLinije(zag, sta).Where(Function(l) s(l.Item1("RMZ_SKLADISTE")) = s(v("SkladID")) AndAlso DanZaglavlja(l.Item1) <= dan AndAlso s(l.Item1("RMZ_ID")) <> s(v("ZagID"))).
+                                  GroupBy(Function(l) s(l.Item2("RMS_SIFRA"))).OrderBy(Function(x) x.Key)
+                        Dim kol = g.Sum(Function(l) Kolicina(l.Item2))
+                        If kol <> 0D Then NovaStavka(robno, CInt(v("ZagID")), g.Key)("RMS_ULAZ") = kol
+                    Next
+                    Return gotovo("")
+                Case "Nivelacija_Copy"
+                    ' The levelling's header and lines copied into each warehouse sent, dated the day sent, under the warehouse's next number.
+                    Dim z = zaglavlje(v("ZagID"))
+                    If z Is Nothing Then Return gotovo("")
+                    For Each sk As DataRow In CType(v("DSSklad"), DataSet).Tables(0).Rows
+                        Dim n = zag.Rows.Add(z.ItemArray)
+                        n("RMZ_ID") = NajveciId(robno) + 1 : n("RMZ_SKLADISTE") = sk("SKL_ID") : n("RMZ_DATDOK") = CDate(v("Datum")).Date
+                        n("RMZ_DOK") = CStr(zag.Rows.Cast(Of DataRow)().Count(Function(x) s(x("RMZ_SKLADISTE")) = s(sk("SKL_ID")) AndAlso s(x("RMZ_VD")) = s(z("RMZ_VD"))))
+                        For Each r In stavke(z("RMZ_ID"))
+                            Dim k = sta.Rows.Add(r.ItemArray)
+                            k("RMS_ID") = NajveciId(robno) + 1 : k("RMZ_ID") = n("RMZ_ID")
+                        Next
+                    Next
+                    Return gotovo("")
+                Case "Zaduge_SpajanjeDvijeKalkulacije"
+                    ' The second calculation's lines moved into the first; the second goes.
+                    Dim iz = zaglavlje(v("izZagID"))
+                    If iz Is Nothing OrElse zaglavlje(v("uZagID")) Is Nothing Then Return gotovo("")
+                    For Each r In stavke(v("izZagID"))
+                        r("RMZ_ID") = CInt(v("uZagID"))
+                    Next
+                    zag.Rows.Remove(iz)
+                    Return gotovo("")
+                Case "Inventure_ImportCSV"
+                    ' The lines sent (the screen's lines worked out with the counted quantities of the file) replace the inventory's.
+                    For Each r In stavke(v("ZagID"))
+                        sta.Rows.Remove(r)
+                    Next
+                    For Each r As DataRow In CType(v("DS"), DataSet).Tables(0).Rows
+                        Dim n = NovaStavka(robno, CInt(v("ZagID")), s(r("RMS_SIFRA")))
+                        For Each c As DataColumn In r.Table.Columns.Cast(Of DataColumn)().Where(Function(x) sta.Columns.Contains(x.ColumnName) AndAlso Not {"RMS_ID", "RMZ_ID"}.Contains(x.ColumnName))
+                            If Not IsDBNull(r(c)) Then n(c.ColumnName) = r(c)
+                        Next
+                    Next
+                    Return gotovo("")
+                Case "Inventure_DodavanjeKnjigovodstvenihSifri"
+                    Return gotovo(KnjigovodstveneSifre(firma, robno, CInt(v("ZagID")), s(v("Skladiste")), CDate(v("NaDan")).Date))
+                Case "Revalorizacija_PopulateGrid"
+                    Return New Dictionary(Of String, Object) From {{"", Revalorizacija(firma, robno, s(v("Sklad")), CDate(v("OdDat")).Date, CDate(v("Datum")).Date)}, {"sMessage", ""}}
+                Case "Revalorizacija"
+                    ' A line per article sent: its new NC and prices, the value change (book stock times the new NC less the book value,
+                    ' as RevalorizacijaForm counts the effect) as RMS_ULAZNV; the warehouse's price list takes the NC (and with
+                    ' isAllPrices 1 the VPC and MPC).
+                    Dim z = zaglavlje(v("ZagID"))
+                    Dim knjiga = Revalorizacija(firma, robno, s(v("Sklad")), Date.MinValue, If(z Is Nothing, CDate(v("Datum")).Date, DanZaglavlja(z))).Tables(0)
+                    For Each r As DataRow In CType(v("DS"), DataSet).Tables(0).Rows
+                        Dim b = knjiga.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) s(x("SKC_SIFRA")) = s(r("SIFRA")))
+                        Dim n = NovaStavka(robno, CInt(v("ZagID")), s(r("SIFRA")))
+                        n("RMS_NC") = r("NC") : n("RMS_VPC") = r("VPC") : n("RMS_MPC") = r("MPC") : n("RMS_TARIFA") = r("TARIFA") : n("RMS_POREZPOS") = r("POREZPOS")
+                        If b IsNot Nothing Then n("RMS_ULAZNV") = Math.Round(CDec(b("Stanje")) * CDec(r("NC")) - CDec(b("Saldo")), 2)
+                        For Each c In cijene.Where(Function(x) s(x("SKC_SKLADISTE")) = s(v("Sklad")) AndAlso s(x("SKC_SIFRA")) = s(r("SIFRA")))
+                            c("SKC_NC") = r("NC")
+                            If CInt(v("isAllPrices")) = 1 Then c("SKC_CIJENABEZ") = r("VPC") : c("SKC_CIJENASA") = r("MPC")
+                        Next
+                    Next
+                    Return gotovo("")
+                Case "Prijenosnice_PopulateInventureZaServis", "PomocniDokumenti_PopulateZaCjenovnikServis"
+                    ' The warehouse's kept inventories (kinds 8x), or its auxiliary documents, to pick one from (ResponseForm).
+                    Dim t As New DataTable("Dokumenti")
+                    t.Columns.Add("RMZ_ID", GetType(Integer)) : t.Columns.Add("RMZ_DOK") : t.Columns.Add("RMZ_DATDOK", GetType(Date)) : t.Columns.Add("P_NAZIV")
+                    Dim partner = Function(sifra As Object) Tekst(Red(firma, "Partneri", "P_SIFRA", sifra), "P_NAZIV")
+                    If op.Name.StartsWith("Prijenosnice") Then
+                        For Each z In zag.Rows.Cast(Of DataRow)().Where(Function(x) s(x("RMZ_SKLADISTE")) = s(v("ID")) AndAlso s(x("RMZ_VD")).Length = 2 AndAlso s(x("RMZ_VD")).StartsWith("8")).OrderBy(Function(x) CInt(x("RMZ_ID")))
+                            t.Rows.Add(z("RMZ_ID"), z("RMZ_DOK"), z("RMZ_DATDOK"), partner(z("RMZ_PARTNER")))
+                        Next
+                    Else
+                        For Each z In Redovi(Kept(firma, "PomDok", False)).Where(Function(x) s(x("RMZ_SKLADISTE")) = s(v("ID")))
+                            t.Rows.Add(z("PZ_ID"), z("PZ_DOK"), z("PZ_DATDOK"), If(s(z("PARTNERNAZIV")) <> "", s(z("PARTNERNAZIV")), partner(z("PZ_PARTNER"))))
+                        Next
+                    End If
+                    Return Odgovor(op, New Dictionary(Of String, Object) From {{"XDT", t}, {"sOdgovor", ""}})
+                Case "Prijenosnice_PraznjenjePolaznogSkladista", "Prijenosnice_PravljenjeOdKalkulacije", "Prijenosnice_PravljenjeOdInventure"
+                    Return Odgovor(op, New Dictionary(Of String, Object) From {{"SMessgae", Prijenos(firma, robno, op.Name.Substring(13), ulaz)}, {"odgovor", 0}})
+            End Select
+        End SyncLock
         Return Nothing
+    End Function
+
+    ''' <summary>A table as the one table of a data set.</summary>
+    Private Shared Function Paket(t As DataTable) As DataSet
+        Dim ds As New DataSet(t.TableName)
+        ds.Tables.Add(t)
+        Return ds
+    End Function
+
+    ''' <summary>A header's document day (the least date when it has none).</summary>
+    Private Shared Function DanZaglavlja(z As DataRow) As Date
+        Return If(IsDBNull(z("RMZ_DATDOK")), Date.MinValue, CDate(z("RMZ_DATDOK")).Date)
+    End Function
+
+    ''' <summary>A line's quantity in less out.</summary>
+    Private Shared Function Kolicina(r As DataRow) As Decimal
+        Return If(IsDBNull(r("RMS_ULAZ")), 0D, CDec(r("RMS_ULAZ"))) - If(IsDBNull(r("RMS_IZLAZ")), 0D, CDec(r("RMS_IZLAZ")))
+    End Function
+
+    ''' <summary>The kept lines that move stock, each with its header: all but orders (kinds 1x), pro-formas (3x) and periodic inventories (0).</summary>
+    Private Shared Function RobneLinije(zag As DataTable, sta As DataTable) As List(Of Tuple(Of DataRow, DataRow))
+        Dim zaglavlja = zag.Rows.Cast(Of DataRow)().Where(Function(z) Not IsDBNull(z("RMZ_VD")) AndAlso Not {0, 1, 3}.Contains(CInt(z("RMZ_VD")) \ 10) AndAlso CInt(z("RMZ_VD")) <> 0).ToDictionary(Function(z) Convert.ToString(z("RMZ_ID")))
+        Return sta.Rows.Cast(Of DataRow)().Where(Function(r) zaglavlja.ContainsKey(Convert.ToString(r("RMZ_ID")))).Select(Function(r) Tuple.Create(zaglavlja(Convert.ToString(r("RMZ_ID"))), r)).ToList()
+    End Function
+
+    ''' <summary>A new kept line of the header with the article's code, its amounts 0 and texts empty.</summary>
+    Private Shared Function NovaStavka(robno As DataSet, zagId As Integer, sifra As String) As DataRow
+        Dim sta = RobnaTabela(robno, "tblRMSta")
+        Dim n = sta.NewRow()
+        For Each c As DataColumn In sta.Columns
+            If c.DataType Is GetType(Decimal) Then n(c) = 0D Else If c.DataType Is GetType(String) Then n(c) = ""
+        Next
+        n("RMS_ID") = NajveciId(robno) + 1 : n("RMZ_ID") = zagId : n("RMS_SIFRA") = sifra
+        sta.Rows.Add(n)
+        Return n
+    End Function
+
+    ''' <summary>The article's row, its group's name and its tariff's rate, from the kept code lists.</summary>
+    Private Function ArtikalRobno(firma As String, sifra As Object) As Tuple(Of DataRow, String, Decimal)
+        Dim a = Red(firma, "Artikli", "ART_SIFRA", sifra)
+        Dim tarifa = If(a Is Nothing, Nothing, Red(firma, "Tarife", "TAR_BROJ", a("ART_TARIFA")))
+        Dim posto = If(Tekst(tarifa, "TAR_POSTO") = "", 0D, Convert.ToDecimal(tarifa("TAR_POSTO"), Globalization.CultureInfo.InvariantCulture))
+        Return Tuple.Create(a, If(a Is Nothing, "", Tekst(Red(firma, "GrupeArtikala", "AGP_ID", a("ART_GRUPA")), "AGP_NAZIV")), posto)
+    End Function
+
+    ''' <summary>
+    ''' An inventory's print (Report_Inventura; RMInventuraLReport, RMInvListaReport): table RobnoTablica, one row a kept line of
+    ''' the header (those whose RMS_ID the table sent names, when one is sent), with its header's and article's columns and the
+    ''' group's name (AGP_NAZIV), in the sort sent, numbered (RBR). The book, counted and difference columns are the line's own
+    ''' (RMS_SERBR, RMS_GARANCIJA, RMS_ULAZ ..., as InventuraForm keeps them).
+    ''' </summary>
+    Private Function IspisInventure(firma As String, robno As DataSet, zagId As Integer, sort As Object, odabrane As DataSet) As DataSet
+        Dim zag = RobnaTabela(robno, "tblRMZag"), sta = RobnaTabela(robno, "tblRMSta")
+        Dim artikli = Kept(firma, "Artikli", False)
+        Dim art = If(artikli Is Nothing OrElse artikli.Tables.Count = 0, New DataTable(), artikli.Tables(0))
+        Dim t As New DataTable("RobnoTablica")
+        For Each izvor In {sta, zag, art}
+            For Each c As DataColumn In izvor.Columns
+                If Not t.Columns.Contains(c.ColumnName) Then t.Columns.Add(c.ColumnName, c.DataType)
+            Next
+        Next
+        If Not t.Columns.Contains("AGP_NAZIV") Then t.Columns.Add("AGP_NAZIV")
+        t.Columns.Add("RBR", GetType(Integer))
+        Dim ids = If(odabrane Is Nothing OrElse odabrane.Tables.Count = 0, Nothing, odabrane.Tables(0).Rows.Cast(Of DataRow)().Select(Function(r) Convert.ToString(r(0))).ToList())
+        Dim z = zag.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) CInt(x("RMZ_ID")) = zagId)
+        For Each s In sta.Select("RMZ_ID = " & zagId, "RMS_ID").Where(Function(x) ids Is Nothing OrElse ids.Contains(Convert.ToString(x("RMS_ID"))))
+            Dim red = t.NewRow()
+            Dim a = ArtikalRobno(firma, s("RMS_SIFRA"))
+            For Each izvor In {a.Item1, z, s}.Where(Function(x) x IsNot Nothing)
+                For Each c As DataColumn In izvor.Table.Columns
+                    If Not IsDBNull(izvor(c)) AndAlso t.Columns.Contains(c.ColumnName) Then red(c.ColumnName) = izvor(c)
+                Next
+            Next
+            red("AGP_NAZIV") = a.Item2
+            t.Rows.Add(red)
+        Next
+        Poredaj(t, sort, Function(k) k, "RMS_ID")
+        For i = 0 To t.Rows.Count - 1
+            t.Rows(i)("RBR") = i + 1
+        Next
+        Dim ds As New DataSet("Izvjestaji1")
+        ds.Tables.Add(t)
+        Return ds
+    End Function
+
+    ''' <summary>
+    ''' The policies' print (Politike_Print; RMPolitikeReport, table PolitikeDT): each line of the kept invoices (kinds 2x) dated
+    ''' in the period whose discount description (RMS_POPUSTOPIS, the applied policies' names joined by "+") names the policy,
+    ''' with its code, the article's name and unit, quantity out, discount value and its description and percentages.
+    ''' </summary>
+    Private Function IspisPolitike(firma As String, robno As DataSet, od As Date, doDan As Date, naziv As String) As DataSet
+        Dim t As New DataTable("PolitikeDT")
+        For Each k In {"SIFRA", "NAZIV", "JM", "POPUSTOPIS", "POPUSTRACUNICA"}
+            t.Columns.Add(k)
+        Next
+        t.Columns.Add("KOL", GetType(Decimal)) : t.Columns.Add("POPUSTV", GetType(Decimal))
+        Dim zaglavlja = RobnaTabela(robno, "tblRMZag").Rows.Cast(Of DataRow)().Where(Function(z) Convert.ToString(z("RMZ_VD")).Length = 2 AndAlso Convert.ToString(z("RMZ_VD")).StartsWith("2") AndAlso
+                                                                                      DanZaglavlja(z) >= od AndAlso DanZaglavlja(z) <= doDan).ToDictionary(Function(z) Convert.ToString(z("RMZ_ID")))
+        For Each s In RobnaTabela(robno, "tblRMSta").Select("", "RMS_ID").Where(Function(x) zaglavlja.ContainsKey(Convert.ToString(x("RMZ_ID"))) AndAlso
+                                                                                   Convert.ToString(x("RMS_POPUSTOPIS")).Split("+"c).Contains(naziv.Replace("+", " ")))
+            Dim a = Red(firma, "Artikli", "ART_SIFRA", s("RMS_SIFRA"))
+            t.Rows.Add(s("RMS_SIFRA"), Tekst(a, "ART_NAZIV"), Tekst(a, "ART_JM"), s("RMS_POPUSTOPIS"), s("RMS_POPUSTRACUNICA"), If(IsDBNull(s("RMS_IZLAZ")), 0D, s("RMS_IZLAZ")), If(IsDBNull(s("RMS_POPUSTV")), 0D, s("RMS_POPUSTV")))
+        Next
+        Dim ds As New DataSet("RmIzvjestaji1")
+        ds.Tables.Add(t)
+        Return ds
+    End Function
+
+    ''' <summary>
+    ''' A price list service (CjenovnikServisiForm, SkladCijene_Servis_*) on the chosen prices sent (their warehouse and code, the
+    ''' target warehouse SKLADISTE_NA and the value VRIJEDNOST): KopirajCijene copies each price into the target warehouse,
+    ''' Marza sets the VPC to the NC plus that margin in % and the MPC to the VPC with the tariff's tax, MinMarza keeps the value
+    ''' as the minimal margin, AktivirajDeaktiviraj turns each price's active mark over. Gives how many prices it changed.
+    ''' </summary>
+    Private Function ServisCijena(firma As String, vrsta As String, odabrane As DataTable) As Integer
+        Dim t = Kept(firma, "SkladCijene_Stream", True).Tables(0)
+        Dim broj = 0
+        Dim iznos = Function(r As DataRow, k As String) If(r.Table.Columns.Contains(k) AndAlso Not IsDBNull(r(k)), CDec(r(k)), 0D)
+        For Each r As DataRow In odabrane.Rows
+            Dim sklad = If(vrsta = "KopirajCijene", r("SKLADISTE_NA"), r("SKC_SKLADISTE"))
+            Dim c = t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Convert.ToString(x("SKC_SKLADISTE")) = Convert.ToString(sklad) AndAlso Convert.ToString(x("SKC_SIFRA")) = Convert.ToString(r("SKC_SIFRA")))
+            If c Is Nothing AndAlso vrsta <> "KopirajCijene" Then Continue For
+            Select Case vrsta
+                Case "KopirajCijene"
+                    If c Is Nothing Then c = t.Rows.Add()
+                    For Each k In t.Columns.Cast(Of DataColumn)().Where(Function(x) r.Table.Columns.Contains(x.ColumnName))
+                        c(k) = r(k.ColumnName)
+                    Next
+                    c("SKC_SKLADISTE") = sklad
+                Case "Marza"
+                    c("SKC_CIJENABEZ") = Math.Round(iznos(c, "SKC_NC") * (1D + CDec(r("VRIJEDNOST")) / 100D), 2)
+                    c("SKC_CIJENASA") = Math.Round(CDec(c("SKC_CIJENABEZ")) * (1D + iznos(r, "TAR_POSTO") / 100D), 2)
+                Case "MinMarza" : c("SKC_MINMARZA") = r("VRIJEDNOST")
+                Case Else : c("SKC_AKTIVNO") = Not (Not IsDBNull(c("SKC_AKTIVNO")) AndAlso CBool(c("SKC_AKTIVNO")))
+            End Select
+            broj += 1
+        Next
+        Return broj
+    End Function
+
+    ''' <summary>
+    ''' The articles with stock in the warehouse on the inventory's day that the inventory has no line of, each a new line with
+    ''' the book stock (RMS_SERBR), the book price and value (RMS_FC, RMS_POS_UDIOZAVODA: at the retail value in a retail
+    ''' inventory of a warehouse that keeps no wholesale prices, at the wholesale value where SKL_VPC is 1, else at the purchase
+    ''' value, as InventuraForm reads them) and the price list's prices and the tariff; the count is left to the screen.
+    ''' </summary>
+    Private Function KnjigovodstveneSifre(firma As String, robno As DataSet, zagId As Integer, sklad As String, naDan As Date) As String
+        Dim zag = RobnaTabela(robno, "tblRMZag"), sta = RobnaTabela(robno, "tblRMSta")
+        Dim z = zag.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) CInt(x("RMZ_ID")) = zagId)
+        If z Is Nothing Then Return ""
+        Dim skladVPC = Tekst(Red(firma, "Sklad", "SKL_ID", sklad), "SKL_VPC")
+        Dim vrijednost = If(Convert.ToString(z("RMZ_VD")) = "82" AndAlso skladVPC <> "1", "MPV", If(skladVPC = "1", "VPV", "NV"))
+        Dim ima = sta.Select("RMZ_ID = " & zagId).Select(Function(x) Convert.ToString(x("RMS_SIFRA"))).ToList()
+        Dim iznos = Function(r As DataRow, k As String) If(r Is Nothing OrElse IsDBNull(r(k)), 0D, CDec(r(k)))
+        For Each g In RobneLinije(zag, sta).Where(Function(l) Convert.ToString(l.Item1("RMZ_SKLADISTE")) = sklad AndAlso DanZaglavlja(l.Item1) <= naDan AndAlso CInt(l.Item1("RMZ_ID")) <> zagId).
+                      GroupBy(Function(l) Convert.ToString(l.Item2("RMS_SIFRA"))).Where(Function(x) Not ima.Contains(x.Key)).OrderBy(Function(x) x.Key)
+            Dim kol = g.Sum(Function(l) Kolicina(l.Item2))
+            If kol = 0D Then Continue For
+            Dim saldo = g.Sum(Function(l) iznos(l.Item2, "RMS_ULAZ" & vrijednost) - iznos(l.Item2, "RMS_IZLAZ" & vrijednost))
+            Dim sifra = g.Key
+            Dim c = Redovi(Kept(firma, "SkladCijene_Stream", False)).FirstOrDefault(Function(x) Convert.ToString(x("SKC_SKLADISTE")) = sklad AndAlso Convert.ToString(x("SKC_SIFRA")) = sifra)
+            Dim a = ArtikalRobno(firma, sifra)
+            Dim n = NovaStavka(robno, zagId, sifra)
+            n("RMS_SERBR") = kol.ToString(Globalization.CultureInfo.InvariantCulture) : n("RMS_POS_UDIOZAVODA") = Math.Round(saldo, 2) : n("RMS_FC") = Math.Round(saldo / kol, 6)
+            n("RMS_NC") = iznos(c, "SKC_NC") : n("RMS_VPC") = iznos(c, "SKC_CIJENABEZ") : n("RMS_MPC") = iznos(c, "SKC_CIJENASA")
+            n("RMS_TARIFA") = Tekst(a.Item1, "ART_TARIFA") : n("RMS_POREZPOS") = a.Item3
+        Next
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' The revaluation's articles (Revalorizacija_PopulateGrid; RevalorizacijaForm): each article of the warehouse's price list with
+    ''' lines of posted documents of the warehouse dated in the period (the screen's note: only posted documents count), with
+    ''' its name, unit, catalogue number, group's and producer's names, tariff, price list prices and margin in %, its book stock
+    ''' and purchase value (Stanje, Saldo: in less out) and their average (knnc), the average entry NC of the warehouse's and of
+    ''' all warehouses' calculations (ulnc, gulnc) and whether the warehouse has one of it (ISKALK); knc and nnc 0, as the
+    ''' screen fills them.
+    ''' </summary>
+    Private Function Revalorizacija(firma As String, robno As DataSet, sklad As String, od As Date, doDan As Date) As DataSet
+        Dim t As New DataTable("Revalorizacija")
+        For Each k In {"SKC_SIFRA", "ART_NAZIV", "ART_JM", "ART_KATBR", "Grupa", "Proizvodjac", "TAR_BROJ"}
+            t.Columns.Add(k)
+        Next
+        For Each k In {"TAR_POSTO", "SKC_NC", "MarzaPos", "SKC_CIJENABEZ", "SKC_CIJENASA", "knc", "knnc", "ulnc", "gulnc", "nnc", "Stanje", "Saldo"}
+            t.Columns.Add(k, GetType(Decimal))
+        Next
+        t.Columns.Add("ISKALK", GetType(Integer))
+        Dim iznos = Function(r As DataRow, k As String) If(r Is Nothing OrElse IsDBNull(r(k)), 0D, CDec(r(k)))
+        Dim prosjek = Function(l As List(Of Tuple(Of DataRow, DataRow))) If(l.Sum(Function(x) iznos(x.Item2, "RMS_ULAZ")) = 0D, 0D, Math.Round(l.Sum(Function(x) iznos(x.Item2, "RMS_ULAZNV")) / l.Sum(Function(x) iznos(x.Item2, "RMS_ULAZ")), 6))
+        Dim linije = RobneLinije(RobnaTabela(robno, "tblRMZag"), RobnaTabela(robno, "tblRMSta")).Where(Function(l) Tekst(l.Item1, "RMZ_KNJIZENO") = "True" AndAlso DanZaglavlja(l.Item1) >= od AndAlso DanZaglavlja(l.Item1) <= doDan).ToList()
+        Dim kalkulacije = linije.Where(Function(l) Convert.ToString(l.Item1("RMZ_VD")).StartsWith("6")).ToList()
+        For Each c In Redovi(Kept(firma, "SkladCijene_Stream", False)).Where(Function(x) Convert.ToString(x("SKC_SKLADISTE")) = sklad)
+            Dim sifra = Convert.ToString(c("SKC_SIFRA"))
+            Dim svoje = linije.Where(Function(l) Convert.ToString(l.Item1("RMZ_SKLADISTE")) = sklad AndAlso Convert.ToString(l.Item2("RMS_SIFRA")) = sifra).ToList()
+            If svoje.Count = 0 Then Continue For
+            Dim a = ArtikalRobno(firma, sifra)
+            Dim stanje = svoje.Sum(Function(l) Kolicina(l.Item2)), saldo = svoje.Sum(Function(l) iznos(l.Item2, "RMS_ULAZNV") - iznos(l.Item2, "RMS_IZLAZNV"))
+            Dim nc = iznos(c, "SKC_NC"), vpc = iznos(c, "SKC_CIJENABEZ")
+            Dim uSkladistu = kalkulacije.Where(Function(l) Convert.ToString(l.Item1("RMZ_SKLADISTE")) = sklad AndAlso Convert.ToString(l.Item2("RMS_SIFRA")) = sifra).ToList()
+            t.Rows.Add(sifra, Tekst(a.Item1, "ART_NAZIV"), Tekst(a.Item1, "ART_JM"), Tekst(a.Item1, "ART_KATBR"), a.Item2, Tekst(Red(firma, "Partneri", "P_SIFRA", If(a.Item1 Is Nothing, Nothing, a.Item1("ART_PROIZVID"))), "P_NAZIV"),
+                       Tekst(a.Item1, "ART_TARIFA"), a.Item3, nc, If(nc = 0D, 0D, Math.Round((vpc - nc) / nc * 100D, 2)), vpc, iznos(c, "SKC_CIJENASA"), 0D, If(stanje = 0D, 0D, Math.Round(saldo / stanje, 6)),
+                       prosjek(uSkladistu), prosjek(kalkulacije.Where(Function(l) Convert.ToString(l.Item2("RMS_SIFRA")) = sifra).ToList()), 0D, stanje, Math.Round(saldo, 2), If(uSkladistu.Count > 0, 1, 0))
+        Next
+        Dim ds As New DataSet("Revalorizacija")
+        ds.Tables.Add(t)
+        Return ds
+    End Function
+
+    ''' <summary>
+    ''' A transfer's lines made by a service of PrijenosniceForm (Prijenosnice_*, ZagID1 the issuing header, ZagID2 its receiving
+    ''' side): the stock up to the day of the issuing warehouse (PraznjenjePolaznogSkladista), the calculation's lines picked
+    ''' (PravljenjeOdKalkulacije, DTPolazno: SIFRA, KOLICINA, NC) or the shortages of the inventory NastaloOdZag (its lines'
+    ''' negative differences, PravljenjeOdInventure). Each an issuing line out at the issuing warehouse's prices and its incoming
+    ''' line in at the receiving warehouse's, each naming the other (RMS_OTACID), as a transfer's save keeps them (Roba.vb).
+    ''' The price method sent (NacinCijena, the transfer's delivery kind) names no rule: the price lists' prices are taken.
+    ''' </summary>
+    Private Function Prijenos(firma As String, robno As DataSet, vrsta As String, ulaz As Dictionary(Of String, Object)) As String
+        Dim zag = RobnaTabela(robno, "tblRMZag"), sta = RobnaTabela(robno, "tblRMSta")
+        Dim sklad1 = Convert.ToString(ulaz("SkladID1")), sklad2 = Convert.ToString(ulaz("SkladID2"))
+        Dim kolicine As New List(Of Tuple(Of String, Decimal, Object))
+        Select Case vrsta
+            Case "PraznjenjePolaznogSkladista"
+                For Each g In RobneLinije(zag, sta).Where(Function(l) Convert.ToString(l.Item1("RMZ_SKLADISTE")) = sklad1 AndAlso DanZaglavlja(l.Item1) <= CDate(ulaz("Datum")).Date AndAlso Convert.ToString(l.Item1("RMZ_ID")) <> Convert.ToString(ulaz("ZagID1"))).
+                              GroupBy(Function(l) Convert.ToString(l.Item2("RMS_SIFRA"))).OrderBy(Function(x) x.Key)
+                    If g.Sum(Function(l) Kolicina(l.Item2)) > 0D Then kolicine.Add(Tuple.Create(g.Key, g.Sum(Function(l) Kolicina(l.Item2)), CObj(Nothing)))
+                Next
+            Case "PravljenjeOdKalkulacije"
+                For Each r As DataRow In CType(ulaz("DTPolazno"), DataTable).Rows
+                    kolicine.Add(Tuple.Create(Convert.ToString(r("SIFRA")), CDec(r("KOLICINA")), r("NC")))
+                Next
+            Case Else
+                For Each r In sta.Select("RMZ_ID = " & CInt(ulaz("NastaloOdZag")) & " AND RMS_ULAZ < 0", "RMS_ID")
+                    kolicine.Add(Tuple.Create(Convert.ToString(r("RMS_SIFRA")), -CDec(r("RMS_ULAZ")), CObj(Nothing)))
+                Next
+        End Select
+        Dim iznos = Function(r As DataRow, k As String) If(r Is Nothing OrElse IsDBNull(r(k)), 0D, CDec(r(k)))
+        Dim cijene = {"RMS_NC", "RMS_MARZA", "RMS_VPC", "RMS_POREZ", "RMS_MPC"}, vrijednosti = {"NV", "MARZAV", "VPV", "POREZV", "MPV"}
+        For Each k In kolicine
+            Dim sifra = k.Item1
+            Dim a = ArtikalRobno(firma, sifra)
+            Dim strane As New List(Of DataRow)
+            For Each strana In {Tuple.Create(CInt(ulaz("ZagID1")), sklad1, "IZLAZ"), Tuple.Create(CInt(ulaz("ZagID2")), sklad2, "ULAZ")}
+                Dim skladiste = strana.Item2
+                Dim c = Redovi(Kept(firma, "SkladCijene_Stream", False)).FirstOrDefault(Function(x) Convert.ToString(x("SKC_SKLADISTE")) = skladiste AndAlso Convert.ToString(x("SKC_SIFRA")) = sifra)
+                Dim n = NovaStavka(robno, strana.Item1, sifra)
+                n("RMS_NC") = If(k.Item3 Is Nothing OrElse IsDBNull(k.Item3), iznos(c, "SKC_NC"), CDec(k.Item3))
+                n("RMS_VPC") = iznos(c, "SKC_CIJENABEZ") : n("RMS_MPC") = iznos(c, "SKC_CIJENASA")
+                n("RMS_MARZA") = CDec(n("RMS_VPC")) - CDec(n("RMS_NC")) : n("RMS_POREZ") = CDec(n("RMS_MPC")) - CDec(n("RMS_VPC"))
+                n("RMS_TARIFA") = Tekst(a.Item1, "ART_TARIFA") : n("RMS_POREZPOS") = a.Item3
+                n("RMS_" & strana.Item3) = k.Item2
+                For i = 0 To cijene.Length - 1
+                    n("RMS_" & strana.Item3 & vrijednosti(i)) = Math.Round(k.Item2 * CDec(n(cijene(i))), 2)
+                Next
+                strane.Add(n)
+            Next
+            strane(0)("RMS_OTACID") = strane(1)("RMS_ID") : strane(1)("RMS_OTACID") = strane(0)("RMS_ID")
+        Next
+        Return ""
     End Function
 
 End Class
