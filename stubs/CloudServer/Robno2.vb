@@ -23,9 +23,12 @@ Partial Public Class Store
                  "Cjenovnik_DeAktiviraj_BezPrometa", "Cjenovnik_DeAktiviraj_BezStanja", "OsvjeziStatusAktivno", "Artikli_DeaktiviranSelektirane",
                  "VratiArtikalCjenovniku", "SkladCijene_Servis_KopirajCijene", "SkladCijene_Servis_Marza", "SkladCijene_Servis_MinMarza",
                  "SkladCijene_Servis_AktivirajDeaktiviraj", "Ostali_ZamjeniUlazIzlaz", "Ostali_OdLagera", "Nivelacija_Copy", "Zaduge_SpajanjeDvijeKalkulacije",
-                 "Inventure_ImportCSV", "Inventure_DodavanjeKnjigovodstvenihSifri", "Revalorizacija_PopulateGrid", "Revalorizacija",
-                 "Prijenosnice_PopulateInventureZaServis", "PomocniDokumenti_PopulateZaCjenovnikServis", "Prijenosnice_PraznjenjePolaznogSkladista",
-                 "Prijenosnice_PravljenjeOdKalkulacije", "Prijenosnice_PravljenjeOdInventure"}.Contains(op.Name) Then Return Nothing
+                 "Inventure_ImportCSV", "Inventure_DodavanjeKnjigovodstvenihSifri", "Inventure_SpajanjeSifriAzuriranjeStanja", "Revalorizacija_PopulateGrid",
+                 "Revalorizacija", "Refresh_SkladCijene_Stream_Aktivni_Jedan", "Import_Sifrarnik", "Import_Sifrarnik_Append", "Artikli_ImportExcel_Novi",
+                 "ArtikliGrupe_ImportExcel_Novi", "Barkodovi_ImportDT", "Cjenovnik_ImportExcel_Novi", "Cjenovnik_ImportExcel",
+                 "Kalkulacije_GridStavkeIzNarudzbi", "Kalkulacija_ServisIzNarudzbe", "Prijenosnice_PopulateInventureZaServis",
+                 "PomocniDokumenti_PopulateZaCjenovnikServis", "Prijenosnice_PraznjenjePolaznogSkladista", "Prijenosnice_PravljenjeOdKalkulacije",
+                 "Prijenosnice_PravljenjeOdInventure"}.Contains(op.Name) Then Return Nothing
         Dim s = Function(o As Object) Convert.ToString(o)
         Dim v = Function(k As String) As Object
                     Dim x As Object = Nothing
@@ -38,7 +41,7 @@ Partial Public Class Store
             Dim zag = RobnaTabela(robno, "tblRMZag"), sta = RobnaTabela(robno, "tblRMSta")
             Dim zaglavlje = Function(id As Object) zag.Rows.Cast(Of DataRow)().FirstOrDefault(Function(z) s(z("RMZ_ID")) = s(id))
             Dim stavke = Function(id As Object) sta.Rows.Cast(Of DataRow)().Where(Function(x) s(x("RMZ_ID")) = s(id)).OrderBy(Function(x) CInt(x("RMS_ID"))).ToList()
-            Dim cijene = Redovi(Kept(firma, "SkladCijene_Stream", False))
+            Dim cjenovnik = Redovi(Kept(firma, "SkladCijene_Stream", False))
             Select Case op.Name
                 Case "Report_Inventura"
                     Return New Dictionary(Of String, Object) From {{"", IspisInventure(firma, robno, CInt(v("ZagID")), v("xSort"), TryCast(v("DS_Stavke"), DataSet))}, {"sMessage", ""}}
@@ -89,7 +92,7 @@ Partial Public Class Store
                     ' Every price with stock made active; the warehouse's prices without turnover (no line) or without stock made inactive.
                     Dim linije = RobneLinije(zag, sta)
                     Dim stanje = Function(c As DataRow) linije.Where(Function(l) s(l.Item1("RMZ_SKLADISTE")) = s(c("SKC_SKLADISTE")) AndAlso s(l.Item2("RMS_SIFRA")) = s(c("SKC_SIFRA"))).ToList()
-                    For Each c In cijene
+                    For Each c In cjenovnik
                         Dim svoje = stanje(c)
                         Select Case op.Name
                             Case "Cjenovnik_Aktiviraj_VratiKoImaNaStanju" : If svoje.Sum(Function(l) Kolicina(l.Item2)) <> 0D Then c("SKC_AKTIVNO") = True
@@ -100,7 +103,7 @@ Partial Public Class Store
                     Return If(op.Name.EndsWith("NaStanju"), New Dictionary(Of String, Object) From {{"", Paket(New DataTable("ZaAktivaciju"))}}, gotovo(""))
                 Case "OsvjeziStatusAktivno"
                     ' The article's prices in the warehouse (0: every warehouse) made active or not.
-                    For Each c In cijene.Where(Function(x) s(x("SKC_SIFRA")) = s(v("Artikal")) AndAlso (CInt(v("Skladiste")) = 0 OrElse s(x("SKC_SKLADISTE")) = s(v("Skladiste"))))
+                    For Each c In cjenovnik.Where(Function(x) s(x("SKC_SIFRA")) = s(v("Artikal")) AndAlso (CInt(v("Skladiste")) = 0 OrElse s(x("SKC_SKLADISTE")) = s(v("Skladiste"))))
                         c("SKC_AKTIVNO") = CBool(v("isAktivno"))
                     Next
                     Return gotovo("")
@@ -180,8 +183,8 @@ Partial Public Class Store
                         Next
                     Next
                     Return gotovo("")
-                Case "Inventure_DodavanjeKnjigovodstvenihSifri"
-                    Return gotovo(KnjigovodstveneSifre(firma, robno, CInt(v("ZagID")), s(v("Skladiste")), CDate(v("NaDan")).Date))
+                Case "Inventure_DodavanjeKnjigovodstvenihSifri", "Inventure_SpajanjeSifriAzuriranjeStanja"
+                    Return gotovo(KnjigaInventure(firma, robno, CInt(v("ZagID")), s(v("Skladiste")), CDate(v("NaDan")).Date, op.Name.StartsWith("Inventure_Spajanje")))
                 Case "Revalorizacija_PopulateGrid"
                     Return New Dictionary(Of String, Object) From {{"", Revalorizacija(firma, robno, s(v("Sklad")), CDate(v("OdDat")).Date, CDate(v("Datum")).Date)}, {"sMessage", ""}}
                 Case "Revalorizacija"
@@ -195,10 +198,86 @@ Partial Public Class Store
                         Dim n = NovaStavka(robno, CInt(v("ZagID")), s(r("SIFRA")))
                         n("RMS_NC") = r("NC") : n("RMS_VPC") = r("VPC") : n("RMS_MPC") = r("MPC") : n("RMS_TARIFA") = r("TARIFA") : n("RMS_POREZPOS") = r("POREZPOS")
                         If b IsNot Nothing Then n("RMS_ULAZNV") = Math.Round(CDec(b("Stanje")) * CDec(r("NC")) - CDec(b("Saldo")), 2)
-                        For Each c In cijene.Where(Function(x) s(x("SKC_SKLADISTE")) = s(v("Sklad")) AndAlso s(x("SKC_SIFRA")) = s(r("SIFRA")))
+                        For Each c In cjenovnik.Where(Function(x) s(x("SKC_SKLADISTE")) = s(v("Sklad")) AndAlso s(x("SKC_SIFRA")) = s(r("SIFRA")))
                             c("SKC_NC") = r("NC")
                             If CInt(v("isAllPrices")) = 1 Then c("SKC_CIJENABEZ") = r("VPC") : c("SKC_CIJENASA") = r("MPC")
                         Next
+                    Next
+                    Return gotovo("")
+                Case "Refresh_SkladCijene_Stream_Aktivni_Jedan"
+                    ' The active kept prices of the warehouse sent (Tip), as the table the price list merges (tblSkladCijene_Jedan).
+                    Dim pogled = Cijene(firma, False, Nothing)
+                    For Each r In pogled.Tables(0).Rows.Cast(Of DataRow)().Where(Function(x) s(x("SKC_SKLADISTE")) <> s(v("Tip"))).ToList()
+                        pogled.Tables(0).Rows.Remove(r)
+                    Next
+                    pogled.Tables(0).TableName = "tblSkladCijene_Jedan"
+                    Return Procitano(op, ulaz, pogled)
+                Case "Import_Sifrarnik", "Import_Sifrarnik_Append"
+                    ' A code list exported by the program (its cache as XML): partners (1), articles (3) or the nomenclature's groups
+                    ' (4); each row replaces the kept one of its code or is added (the append adds only new codes).
+                    Dim porodica = {"", "Partneri", "", "Artikli", "NomGrupe"}(Math.Max(0, Math.Min(4, CInt(v("Sifrarnik")))))
+                    If porodica = "" Then Return gotovo("")
+                    Dim t = Kept(firma, porodica, True).Tables(0)
+                    Uvezi(t, CType(v("DS"), DataSet).Tables(0), {t.Columns(0).ColumnName}, True, op.Name = "Import_Sifrarnik")
+                    Return gotovo("")
+                Case "Artikli_ImportExcel_Novi", "ArtikliGrupe_ImportExcel_Novi", "Barkodovi_ImportDT"
+                    ' A sheet's rows (RMUpitnaImportExcel, BarCodeManager's CSV) in the columns of the code list: the articles by
+                    ' ART_SIFRA, the groups by AGP_NAZIV (a new one under the next AGP_ID), the barcodes by ART_BARKOD; Nacin 0 adds
+                    ' new ones, 1 updates the kept ones (the barcodes: both).
+                    Dim porodica = If(op.Name.StartsWith("Barkodovi"), "BarKode", If(op.Name.StartsWith("ArtikliGrupe"), "GrupeArtikala", "Artikli"))
+                    Dim nacin = If(porodica = "BarKode", -1, CInt(v("Nacin")))
+                    Dim t = Kept(firma, porodica, True).Tables(0)
+                    Uvezi(t, CType(v("DS"), DataSet).Tables(0), {If(porodica = "BarKode", "ART_BARKOD", If(porodica = "Artikli", "ART_SIFRA", "AGP_NAZIV"))}, nacin <> 1, nacin <> 0)
+                    Return gotovo("")
+                Case "Cjenovnik_ImportExcel_Novi", "Cjenovnik_ImportExcel"
+                    ' A price list sheet: its rows in the price list's columns (CjenovnikForm: SKC_SKLADISTE, SKC_SIFRA and the
+                    ' warehouse kind's own price SKC_CIJENA, retail SKC_CIJENASA else SKC_CIJENABEZ; Nacin 0 adds, 1 updates) or in
+                    ' the sheet's columns paired with them (CjenovnikMapiranjeForm: table Par, sBaza and sExcel; the warehouse sent,
+                    ' first emptied when Isprazni), each by warehouse and code.
+                    Dim ds = CType(v("DS"), DataSet)
+                    Dim redovi = ds.Tables(0).Copy()
+                    Dim vs = CInt(If(v("VS"), 0))
+                    If op.Name = "Cjenovnik_ImportExcel" Then
+                        redovi = New DataTable("Cijene")
+                        redovi.Columns.Add("SKC_SKLADISTE", GetType(Integer))
+                        Dim parovi = ds.Tables("Par").Rows.Cast(Of DataRow)().Where(Function(p) ds.Tables(0).Columns.Contains(s(p("sExcel")))).ToList()
+                        For Each p In parovi.Where(Function(x) Not redovi.Columns.Contains(s(x("sBaza"))))
+                            redovi.Columns.Add(s(p("sBaza")))
+                        Next
+                        For Each r As DataRow In ds.Tables(0).Rows
+                            Dim n = redovi.Rows.Add()
+                            n("SKC_SKLADISTE") = v("SkladID")
+                            For Each p In parovi
+                                n(s(p("sBaza"))) = r(s(p("sExcel")))
+                            Next
+                        Next
+                        If CBool(v("Isprazni")) Then
+                            For Each c In cjenovnik.Where(Function(x) s(x("SKC_SKLADISTE")) = s(v("SkladID")))
+                                c.Table.Rows.Remove(c)
+                            Next
+                        End If
+                    End If
+                    If redovi.Columns.Contains("SKC_CIJENA") Then redovi.Columns("SKC_CIJENA").ColumnName = If(vs = 2, "SKC_CIJENASA", "SKC_CIJENABEZ")
+                    Uvezi(Kept(firma, "SkladCijene_Stream", True).Tables(0), redovi, {"SKC_SKLADISTE", "SKC_SIFRA"}, op.Name = "Cjenovnik_ImportExcel" OrElse CInt(v("Nacin")) = 0, True)
+                    Return gotovo("")
+                Case "Kalkulacije_GridStavkeIzNarudzbi"
+                    ' The warehouse's kept supplier orders (kind 11) dated by the day, with the supplier's name, to pick from.
+                    Dim t As New DataTable("Narudzbe")
+                    t.Columns.Add("RMZ_ID", GetType(Integer)) : t.Columns.Add("RMZ_DOK") : t.Columns.Add("RMZ_DATDOK", GetType(Date)) : t.Columns.Add("RMZ_PARTNER") : t.Columns.Add("PARTNERNAZIV")
+                    For Each z In zag.Rows.Cast(Of DataRow)().Where(Function(x) s(x("RMZ_VD")) = "11" AndAlso s(x("RMZ_SKLADISTE")) = s(v("Skladiste")) AndAlso DanZaglavlja(x) <= CDate(v("Datum_NaDan")).Date).OrderBy(Function(x) CInt(x("RMZ_ID")))
+                        t.Rows.Add(z("RMZ_ID"), z("RMZ_DOK"), z("RMZ_DATDOK"), z("RMZ_PARTNER"), Tekst(Red(firma, "Partneri", "P_SIFRA", z("RMZ_PARTNER")), "P_NAZIV"))
+                    Next
+                    Return Odgovor(op, New Dictionary(Of String, Object) From {{"data", Zip.Spakuj(Paket(t))}, {"sMessage", ""}, {"isZip", True}})
+                Case "Kalkulacija_ServisIzNarudzbe"
+                    ' The chosen supplier orders' lines (their quantity ordered, RMS_IZLAZ, as NarudzbeDobavForm keeps it) become lines in
+                    ' of the calculation: one a line (poStavkama) or one a code, at the order's NC and the warehouse's prices.
+                    Dim ids = s(v("nizNarudzbi")).Split(","c).Select(Function(x) x.Trim()).ToList()
+                    Dim linije = sta.Rows.Cast(Of DataRow)().Where(Function(x) ids.Contains(s(x("RMZ_ID")))).OrderBy(Function(x) CInt(x("RMS_ID"))).ToList()
+                    For Each g In linije.GroupBy(Function(x) If(CBool(v("poStavkama")), s(x("RMS_ID")), s(x("RMS_SIFRA"))))
+                        Dim prva = g.First()
+                        Dim c = cjenovnik.FirstOrDefault(Function(x) s(x("SKC_SKLADISTE")) = s(v("Skladiste")) AndAlso s(x("SKC_SIFRA")) = s(prva("RMS_SIFRA")))
+                        Dim nc = If(IsDBNull(prva("RMS_NC")) OrElse CDec(prva("RMS_NC")) = 0D, If(c Is Nothing OrElse IsDBNull(c("SKC_NC")), 0D, CDec(c("SKC_NC"))), CDec(prva("RMS_NC")))
+                        StavkaUlaza(firma, NovaStavka(robno, CInt(v("uZagID")), s(prva("RMS_SIFRA"))), g.Sum(Function(x) If(IsDBNull(x("RMS_IZLAZ")), 0D, CDec(x("RMS_IZLAZ")))), nc, c)
                     Next
                     Return gotovo("")
                 Case "Prijenosnice_PopulateInventureZaServis", "PomocniDokumenti_PopulateZaCjenovnikServis"
@@ -362,31 +441,48 @@ Partial Public Class Store
     End Function
 
     ''' <summary>
-    ''' The articles with stock in the warehouse on the inventory's day that the inventory has no line of, each a new line with
-    ''' the book stock (RMS_SERBR), the book price and value (RMS_FC, RMS_POS_UDIOZAVODA: at the retail value in a retail
-    ''' inventory of a warehouse that keeps no wholesale prices, at the wholesale value where SKL_VPC is 1, else at the purchase
-    ''' value, as InventuraForm reads them) and the price list's prices and the tariff; the count is left to the screen.
+    ''' An inventory's book (InventuraForm's services): with spoji, its lines of one code joined into the first (the counts
+    ''' summed, Inventure_SpajanjeSifriAzuriranjeStanja), else a line counted 0 added for each article with stock in the
+    ''' warehouse on the day that it has none of (Inventure_DodavanjeKnjigovodstvenihSifri). Each such line then gets the book
+    ''' stock of the kept documents up to the day (RMS_SERBR) and its value and price (RMS_POS_UDIOZAVODA, RMS_FC: at the retail
+    ''' value in a retail inventory of a warehouse that keeps no wholesale prices, at the wholesale value where SKL_VPC is 1,
+    ''' else at the purchase value, as InventuraForm reads them), a new line the price list's prices and the tariff, and its
+    ''' count against the book (PreracunajInventuru).
     ''' </summary>
-    Private Function KnjigovodstveneSifre(firma As String, robno As DataSet, zagId As Integer, sklad As String, naDan As Date) As String
+    Private Function KnjigaInventure(firma As String, robno As DataSet, zagId As Integer, sklad As String, naDan As Date, spoji As Boolean) As String
         Dim zag = RobnaTabela(robno, "tblRMZag"), sta = RobnaTabela(robno, "tblRMSta")
         Dim z = zag.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) CInt(x("RMZ_ID")) = zagId)
         If z Is Nothing Then Return ""
         Dim skladVPC = Tekst(Red(firma, "Sklad", "SKL_ID", sklad), "SKL_VPC")
         Dim vrijednost = If(Convert.ToString(z("RMZ_VD")) = "82" AndAlso skladVPC <> "1", "MPV", If(skladVPC = "1", "VPV", "NV"))
-        Dim ima = sta.Select("RMZ_ID = " & zagId).Select(Function(x) Convert.ToString(x("RMS_SIFRA"))).ToList()
         Dim iznos = Function(r As DataRow, k As String) If(r Is Nothing OrElse IsDBNull(r(k)), 0D, CDec(r(k)))
-        For Each g In RobneLinije(zag, sta).Where(Function(l) Convert.ToString(l.Item1("RMZ_SKLADISTE")) = sklad AndAlso DanZaglavlja(l.Item1) <= naDan AndAlso CInt(l.Item1("RMZ_ID")) <> zagId).
-                      GroupBy(Function(l) Convert.ToString(l.Item2("RMS_SIFRA"))).Where(Function(x) Not ima.Contains(x.Key)).OrderBy(Function(x) x.Key)
-            Dim kol = g.Sum(Function(l) Kolicina(l.Item2))
-            If kol = 0D Then Continue For
-            Dim saldo = g.Sum(Function(l) iznos(l.Item2, "RMS_ULAZ" & vrijednost) - iznos(l.Item2, "RMS_IZLAZ" & vrijednost))
-            Dim sifra = g.Key
-            Dim c = Redovi(Kept(firma, "SkladCijene_Stream", False)).FirstOrDefault(Function(x) Convert.ToString(x("SKC_SKLADISTE")) = sklad AndAlso Convert.ToString(x("SKC_SIFRA")) = sifra)
-            Dim a = ArtikalRobno(firma, sifra)
-            Dim n = NovaStavka(robno, zagId, sifra)
-            n("RMS_SERBR") = kol.ToString(Globalization.CultureInfo.InvariantCulture) : n("RMS_POS_UDIOZAVODA") = Math.Round(saldo, 2) : n("RMS_FC") = Math.Round(saldo / kol, 6)
-            n("RMS_NC") = iznos(c, "SKC_NC") : n("RMS_VPC") = iznos(c, "SKC_CIJENABEZ") : n("RMS_MPC") = iznos(c, "SKC_CIJENASA")
-            n("RMS_TARIFA") = Tekst(a.Item1, "ART_TARIFA") : n("RMS_POREZPOS") = a.Item3
+        Dim knjiga = RobneLinije(zag, sta).Where(Function(l) Convert.ToString(l.Item1("RMZ_SKLADISTE")) = sklad AndAlso DanZaglavlja(l.Item1) <= naDan AndAlso CInt(l.Item1("RMZ_ID")) <> zagId).
+                         GroupBy(Function(l) Convert.ToString(l.Item2("RMS_SIFRA"))).ToDictionary(Function(g) g.Key, Function(g) Tuple.Create(g.Sum(Function(l) Kolicina(l.Item2)), g.Sum(Function(l) iznos(l.Item2, "RMS_ULAZ" & vrijednost) - iznos(l.Item2, "RMS_IZLAZ" & vrijednost))))
+        Dim svoje = sta.Select("RMZ_ID = " & zagId, "RMS_ID").ToList()
+        Dim linije As New List(Of DataRow)
+        If spoji Then
+            For Each g In svoje.GroupBy(Function(x) Convert.ToString(x("RMS_SIFRA")))
+                g.First()("RMS_GARANCIJA") = g.Sum(Function(x) BrojTeksta(x("RMS_GARANCIJA"))).ToString(Globalization.CultureInfo.InvariantCulture)
+                For Each r In g.Skip(1)
+                    sta.Rows.Remove(r)
+                Next
+                linije.Add(g.First())
+            Next
+        Else
+            For Each sifra In knjiga.Keys.Where(Function(k) knjiga(k).Item1 <> 0D AndAlso Not svoje.Any(Function(x) Convert.ToString(x("RMS_SIFRA")) = k)).OrderBy(Function(k) k)
+                Dim kod = sifra
+                Dim c = Redovi(Kept(firma, "SkladCijene_Stream", False)).FirstOrDefault(Function(x) Convert.ToString(x("SKC_SKLADISTE")) = sklad AndAlso Convert.ToString(x("SKC_SIFRA")) = kod)
+                Dim a = ArtikalRobno(firma, kod)
+                Dim n = NovaStavka(robno, zagId, kod)
+                n("RMS_NC") = iznos(c, "SKC_NC") : n("RMS_VPC") = iznos(c, "SKC_CIJENABEZ") : n("RMS_MPC") = iznos(c, "SKC_CIJENASA")
+                n("RMS_TARIFA") = Tekst(a.Item1, "ART_TARIFA") : n("RMS_POREZPOS") = a.Item3 : n("RMS_GARANCIJA") = "0"
+                linije.Add(n)
+            Next
+        End If
+        For Each n In linije
+            Dim b = If(knjiga.ContainsKey(Convert.ToString(n("RMS_SIFRA"))), knjiga(Convert.ToString(n("RMS_SIFRA"))), Tuple.Create(0D, 0D))
+            n("RMS_SERBR") = b.Item1.ToString(Globalization.CultureInfo.InvariantCulture) : n("RMS_POS_UDIOZAVODA") = Math.Round(b.Item2, 2) : n("RMS_FC") = If(b.Item1 = 0D, 0D, Math.Round(b.Item2 / b.Item1, 6))
+            PreracunajInventuru(n, vrijednost)
         Next
         Return ""
     End Function
@@ -480,5 +576,65 @@ Partial Public Class Store
         Next
         Return ""
     End Function
+
+    ''' <summary>
+    ''' Keeps the rows sent in a kept table by their key columns: a row matching a kept one updates its columns sent (azuriraj),
+    ''' another is added (dodaj), under the next id when the table's first column is a number the row does not send; a value
+    ''' that does not fit its column is passed over.
+    ''' </summary>
+    Private Shared Sub Uvezi(t As DataTable, redovi As DataTable, kljuc As String(), dodaj As Boolean, azuriraj As Boolean)
+        For Each r As DataRow In redovi.Rows
+            If kljuc.Any(Function(k) Not redovi.Columns.Contains(k) OrElse Convert.ToString(r(k)).Trim() = "") Then Continue For
+            Dim kept = t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) kljuc.All(Function(k) Convert.ToString(x(k)).Trim() = Convert.ToString(r(k)).Trim()))
+            If If(kept Is Nothing, Not dodaj, Not azuriraj) Then Continue For
+            Dim n = If(kept, t.NewRow())
+            For Each c As DataColumn In redovi.Columns.Cast(Of DataColumn)().Where(Function(x) t.Columns.Contains(x.ColumnName))
+                Try
+                    n(c.ColumnName) = If(IsDBNull(r(c)) OrElse t.Columns(c.ColumnName).DataType Is GetType(String), r(c), Convert.ChangeType(Convert.ToString(r(c)).Trim(), t.Columns(c.ColumnName).DataType, Globalization.CultureInfo.InvariantCulture))
+                Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is InvalidCastException OrElse TypeOf ex Is ArgumentException
+                End Try
+            Next
+            If kept Is Nothing Then
+                If IsNumeric(t.Columns(0).DataType) AndAlso Not redovi.Columns.Contains(t.Columns(0).ColumnName) Then n(0) = t.Rows.Cast(Of DataRow)().Select(Function(x) If(IsDBNull(x(0)), 0, CInt(x(0)))).DefaultIfEmpty(0).Max() + 1
+                t.Rows.Add(n)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>A line's quantity in at the purchase price, with the price list's selling prices (c) and the article's tariff, and its values in.</summary>
+    Private Sub StavkaUlaza(firma As String, n As DataRow, kolicina As Decimal, nc As Decimal, c As DataRow)
+        Dim cijena = Function(k As String) If(c Is Nothing OrElse IsDBNull(c(k)), 0D, CDec(c(k)))
+        Dim a = ArtikalRobno(firma, n("RMS_SIFRA"))
+        n("RMS_ULAZ") = kolicina : n("RMS_FC") = nc : n("RMS_NC") = nc : n("RMS_VPC") = cijena("SKC_CIJENABEZ") : n("RMS_MPC") = cijena("SKC_CIJENASA")
+        n("RMS_MARZA") = CDec(n("RMS_VPC")) - nc : n("RMS_POREZ") = CDec(n("RMS_MPC")) - CDec(n("RMS_VPC"))
+        n("RMS_TARIFA") = Tekst(a.Item1, "ART_TARIFA") : n("RMS_POREZPOS") = a.Item3
+        For Each par In {({"NV", "RMS_NC"}), ({"MARZAV", "RMS_MARZA"}), ({"VPV", "RMS_VPC"}), ({"POREZV", "RMS_POREZ"}), ({"MPV", "RMS_MPC"})}
+            n("RMS_ULAZ" & par(0)) = Math.Round(kolicina * CDec(n(par(1))), 2)
+        Next
+    End Sub
+
+    ''' <summary>A number the inventory's line keeps as text (RMS_SERBR, RMS_GARANCIJA ...), 0 when it holds none.</summary>
+    Private Shared Function BrojTeksta(v As Object) As Decimal
+        Dim s = Convert.ToString(v).Trim().Replace(" ", "")
+        If s.Contains(",") AndAlso Not s.Contains(".") Then s = s.Replace(",", ".") Else s = s.Replace(",", "")
+        Dim d As Decimal
+        Return If(Decimal.TryParse(s, Globalization.NumberStyles.Any, Globalization.CultureInfo.InvariantCulture, d), d, 0D)
+    End Function
+
+    ''' <summary>
+    ''' An inventory line's count against its book, as InventuraForm's PreracunStavki counts it at the price of the book's value
+    ''' (vrijednost MPV: RMS_MPC, VPV: RMS_VPC, NV: RMS_NC): the counted value (RMS_ROK), the difference in quantity (RMS_ULAZ)
+    ''' and value (RMS_ULAZ + vrijednost), the levelling of the book stock to that price (RMS_ZAVISNI_NIV) and the surplus or
+    ''' shortage value without it (RMS_DODATNIOPIS, RMS_POS_DOKTOR).
+    ''' </summary>
+    Private Shared Sub PreracunajInventuru(n As DataRow, vrijednost As String)
+        Dim cijena = CDec(n(If(vrijednost = "MPV", "RMS_MPC", If(vrijednost = "VPV", "RMS_VPC", "RMS_NC"))))
+        Dim knjig = BrojTeksta(n("RMS_SERBR")), stanje = BrojTeksta(n("RMS_GARANCIJA")), saldo = If(IsDBNull(n("RMS_POS_UDIOZAVODA")), 0D, CDec(n("RMS_POS_UDIOZAVODA")))
+        Dim invSaldo = Math.Round(stanje * cijena, 2), nivelacija = Math.Round(knjig * cijena - saldo, 2)
+        Dim razlika = invSaldo - saldo
+        Dim tekst = Function(d As Decimal) d.ToString(Globalization.CultureInfo.InvariantCulture)
+        n("RMS_ROK") = tekst(invSaldo) : n("RMS_ULAZ") = stanje - knjig : n("RMS_ULAZ" & vrijednost) = razlika : n("RMS_ZAVISNI_NIV") = nivelacija
+        n("RMS_DODATNIOPIS") = tekst(If(stanje > knjig, razlika - nivelacija, 0D)) : n("RMS_POS_DOKTOR") = tekst(If(stanje < knjig, razlika - nivelacija, 0D))
+    End Sub
 
 End Class
