@@ -26,7 +26,9 @@ Partial Public Class Store
                  "Inventure_ImportCSV", "Inventure_DodavanjeKnjigovodstvenihSifri", "Inventure_SpajanjeSifriAzuriranjeStanja", "Revalorizacija_PopulateGrid",
                  "Revalorizacija", "Refresh_SkladCijene_Stream_Aktivni_Jedan", "Import_Sifrarnik", "Import_Sifrarnik_Append", "Artikli_ImportExcel_Novi",
                  "ArtikliGrupe_ImportExcel_Novi", "Barkodovi_ImportDT", "Cjenovnik_ImportExcel_Novi", "Cjenovnik_ImportExcel",
-                 "Kalkulacije_GridStavkeIzNarudzbi", "Kalkulacija_ServisIzNarudzbe", "Prijenosnice_PopulateInventureZaServis",
+                 "Kalkulacije_GridStavkeIzNarudzbi", "Kalkulacija_ServisIzNarudzbe", "CD_Import", "Refresh_CjenovniciDobav_Stream",
+                 "Refresh_CjenovniciDobav_Jedan", "CjenDobavljaca_PopulateCBO", "CD_AzurirajSamoSifru_i_Status", "CD_AzurirajJedanArtikal_Sifra_NC_status",
+                 "CD_AzuriranjeJednogArtikla", "CD_AktivacijaArtikla_Cjenovnik", "Prijenosnice_PopulateInventureZaServis",
                  "PomocniDokumenti_PopulateZaCjenovnikServis", "Prijenosnice_PraznjenjePolaznogSkladista", "Prijenosnice_PravljenjeOdKalkulacije",
                  "Prijenosnice_PravljenjeOdInventure"}.Contains(op.Name) Then Return Nothing
         Dim s = Function(o As Object) Convert.ToString(o)
@@ -280,6 +282,61 @@ Partial Public Class Store
                         StavkaUlaza(firma, NovaStavka(robno, CInt(v("uZagID")), s(prva("RMS_SIFRA"))), g.Sum(Function(x) If(IsDBNull(x("RMS_IZLAZ")), 0D, CDec(x("RMS_IZLAZ")))), nc, c)
                     Next
                     Return gotovo("")
+                Case "CD_Import", "Refresh_CjenovniciDobav_Stream", "Refresh_CjenovniciDobav_Jedan", "CjenDobavljaca_PopulateCBO", "CD_AzurirajSamoSifru_i_Status",
+                     "CD_AzurirajJedanArtikal_Sifra_NC_status", "CD_AzuriranjeJednogArtikla"
+                    ' The suppliers' price lists (CjenDobavBeldeliaForm), kept as tblCjenovniciDobavljaca (family CjenovniciDobav): an import's
+                    ' rows in the list's columns (CD_*) for the supplier sent, each replacing the supplier's row of its catalogue number
+                    ' (CD_KATBR) or added under the next CD_ID, dated today; the list (all, or one supplier's), the suppliers that have
+                    ' one (code and name), and one row's own code, status (CD_FIKSNANC), agreed NC and prices as the screen sends them.
+                    Dim t = CjenovniciDobavljaca(firma)
+                    Dim cd = t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) s(x("CD_ID")) = s(If(v("iID"), v("iId"))))
+                    Select Case op.Name
+                        Case "CD_Import"
+                            Dim redovi = CType(v("DS"), DataSet).Tables(0).Copy()
+                            If Not redovi.Columns.Contains("CD_DOBAVLJAC") Then redovi.Columns.Add("CD_DOBAVLJAC")
+                            If Not redovi.Columns.Contains("CD_DATUM") Then redovi.Columns.Add("CD_DATUM", GetType(Date))
+                            For Each r As DataRow In redovi.Rows
+                                r("CD_DOBAVLJAC") = v("Dobavljac") : r("CD_DATUM") = Date.Today
+                            Next
+                            Uvezi(t, redovi, {"CD_DOBAVLJAC", "CD_KATBR"}, True, True)
+                        Case "Refresh_CjenovniciDobav_Stream", "Refresh_CjenovniciDobav_Jedan"
+                            Dim pogled As New DataSet("CjenovniciDobav")
+                            pogled.Tables.Add(t.Clone())
+                            For Each r In t.Rows.Cast(Of DataRow)().Where(Function(x) op.Name.EndsWith("Stream") OrElse {"", "%"}.Contains(s(v("Dobav"))) OrElse s(x("CD_DOBAVLJAC")) = s(v("Dobav")))
+                                pogled.Tables(0).ImportRow(r)
+                            Next
+                            Return Procitano(op, ulaz, pogled)
+                        Case "CjenDobavljaca_PopulateCBO"
+                            Dim d As New DataTable("Dobavljaci")
+                            d.Columns.Add("Sifra") : d.Columns.Add("Naziv")
+                            For Each sifra In t.Rows.Cast(Of DataRow)().Select(Function(x) s(x("CD_DOBAVLJAC"))).Distinct().OrderBy(Function(x) x)
+                                d.Rows.Add(sifra, Tekst(Red(firma, "Partneri", "P_SIFRA", sifra), "P_NAZIV"))
+                            Next
+                            Return New Dictionary(Of String, Object) From {{"", Paket(d)}}
+                        Case Else
+                            If cd IsNot Nothing Then
+                                cd("CD_SIFRA") = v("Sifra") : cd("CD_FIKSNANC") = CShort(If(v("Status"), v("status")))
+                                If op.Name.Contains("_NC_") Then cd("CD_NCNETO") = v("NCDogovorena")
+                                If op.Name = "CD_AzuriranjeJednogArtikla" Then
+                                    cd("CD_NAZIV") = v("Naziv") : cd("CD_NCNETO") = v("NCNeto") : cd("CD_POPUSTPOS") = v("PopustPos") : cd("CD_MARZAPOS") = v("Marza")
+                                    cd("CD_CIJENABEZ") = v("VPC") : cd("CD_CIJENASA") = v("MPC")
+                                End If
+                            End If
+                    End Select
+                    Return gotovo("")
+                Case "CD_AktivacijaArtikla_Cjenovnik"
+                    ' The article's price in the warehouse made active (added when the price list has none), given back as the cache's row.
+                    Dim ds = Kept(firma, "SkladCijene_Stream", True)
+                    Dim c = cjenovnik.FirstOrDefault(Function(x) s(x("SKC_SKLADISTE")) = s(v("Skladiste")) AndAlso s(x("SKC_SIFRA")) = s(v("Sifra")))
+                    If c Is Nothing Then
+                        c = ds.Tables(0).NewRow()
+                        c("SKC_SKLADISTE") = v("Skladiste") : c("SKC_SIFRA") = v("Sifra")
+                        ds.Tables(0).Rows.Add(c)
+                    End If
+                    c("SKC_AKTIVNO") = True
+                    Dim t = ds.Tables(0).Clone()
+                    t.ImportRow(c)
+                    Return Odgovor(op, New Dictionary(Of String, Object) From {{"dtCjena", t}, {"sOdgovor", ""}})
                 Case "Prijenosnice_PopulateInventureZaServis", "PomocniDokumenti_PopulateZaCjenovnikServis"
                     ' The warehouse's kept inventories (kinds 8x), or its auxiliary documents, to pick one from (ResponseForm).
                     Dim t As New DataTable("Dokumenti")
@@ -636,5 +693,22 @@ Partial Public Class Store
         n("RMS_ROK") = tekst(invSaldo) : n("RMS_ULAZ") = stanje - knjig : n("RMS_ULAZ" & vrijednost) = razlika : n("RMS_ZAVISNI_NIV") = nivelacija
         n("RMS_DODATNIOPIS") = tekst(If(stanje > knjig, razlika - nivelacija, 0D)) : n("RMS_POS_DOKTOR") = tekst(If(stanje < knjig, razlika - nivelacija, 0D))
     End Sub
+
+    ''' <summary>The kept suppliers' price lists (family CjenovniciDobav) in the columns CjenDobavBeldeliaForm's grid names, made empty when none is kept.</summary>
+    Private Function CjenovniciDobavljaca(firma As String) As DataTable
+        Dim ds = Kept(firma, "CjenovniciDobav", True)
+        If ds.Tables.Count > 0 Then Return ds.Tables(0)
+        Dim t = ds.Tables.Add("tblCjenovniciDobavljaca")
+        t.Columns.Add("CD_ID", GetType(Integer))
+        For Each k In {"CD_DOBAVLJAC", "CD_SIFRA", "CD_KATBR", "CD_ORGBROJ", "CD_NAZIV", "CD_TARIFA", "CD_EAN13", "CD_MARKA", "CD_BREND", "CD_DOBAVGRUPA", "CD_OPISARTIKLA", "CD_DOSTUPNOST", "CD_GARANCIJA"}
+            t.Columns.Add(k)
+        Next
+        For Each k In {"CD_FC", "CD_ZT", "CD_NC", "CD_MARZAPOS", "CD_CIJENABEZ", "CD_CIJENASA", "CD_MASABRUTO", "CD_MASANETO", "CD_ZAPREMINA", "CD_PAKOVANJE", "CD_NCNETO", "CD_POPUSTPOS", "CD_STARANC", "CD_PROMJENANC"}
+            t.Columns.Add(k, GetType(Decimal)).DefaultValue = 0D
+        Next
+        t.Columns.Add("CD_FIKSNANC", GetType(Short)).DefaultValue = 0S
+        t.Columns.Add("CD_DATUM", GetType(Date))
+        Return t
+    End Function
 
 End Class
