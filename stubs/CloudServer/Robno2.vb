@@ -28,7 +28,8 @@ Partial Public Class Store
                  "ArtikliGrupe_ImportExcel_Novi", "Barkodovi_ImportDT", "Cjenovnik_ImportExcel_Novi", "Cjenovnik_ImportExcel",
                  "Kalkulacije_GridStavkeIzNarudzbi", "Kalkulacija_ServisIzNarudzbe", "CD_Import", "Refresh_CjenovniciDobav_Stream",
                  "Refresh_CjenovniciDobav_Jedan", "CjenDobavljaca_PopulateCBO", "CD_AzurirajSamoSifru_i_Status", "CD_AzurirajJedanArtikal_Sifra_NC_status",
-                 "CD_AzuriranjeJednogArtikla", "CD_AktivacijaArtikla_Cjenovnik", "Prijenosnice_PopulateInventureZaServis",
+                 "CD_AzuriranjeJednogArtikla", "CD_AktivacijaArtikla_Cjenovnik", "Inventure_MobilniCitaci", "Prijenosnice_MobilniCitaci",
+                 "Prijenosnice_OsvjeziNC", "Sigurica_NC", "UprosjecenjeNC_Uprosjeci", "Prijenosnice_PopulateInventureZaServis",
                  "PomocniDokumenti_PopulateZaCjenovnikServis", "Prijenosnice_PraznjenjePolaznogSkladista", "Prijenosnice_PravljenjeOdKalkulacije",
                  "Prijenosnice_PravljenjeOdInventure"}.Contains(op.Name) Then Return Nothing
         Dim s = Function(o As Object) Convert.ToString(o)
@@ -337,6 +338,81 @@ Partial Public Class Store
                     Dim t = ds.Tables(0).Clone()
                     t.ImportRow(c)
                     Return Odgovor(op, New Dictionary(Of String, Object) From {{"dtCjena", t}, {"sOdgovor", ""}})
+                Case "Inventure_MobilniCitaci", "Prijenosnice_MobilniCitaci"
+                    ' The mobile readers' lines (DTStavke: BARKOD, KOL): each barcode's article (kept barcodes, BarKode) counted that
+                    ' quantity more in the inventory (its lines then joined and set against the book, KnjigaInventure), or moved by
+                    ' the transfer (ZagID to its receiving side ZagID2); the barcodes no article has are listed in the answer.
+                    Dim kodovi = Redovi(Kept(firma, "BarKode", False))
+                    Dim nema As New List(Of String)
+                    Dim kolicine As New List(Of Tuple(Of String, Decimal, Object))
+                    For Each r As DataRow In CType(v("DTStavke"), DataTable).Rows
+                        Dim bk = kodovi.FirstOrDefault(Function(x) s(x("ART_BARKOD")) = s(r("BARKOD")))
+                        If bk Is Nothing Then nema.Add(s(r("BARKOD"))) Else kolicine.Add(Tuple.Create(s(bk("ART_SIFRA")), CDec(r("KOL")), CObj(Nothing)))
+                    Next
+                    If op.Name.StartsWith("Prijenosnice") Then
+                        PrijenosStavke(firma, robno, CInt(v("ZagID")), s(v("Skladiste")), CInt(v("ZagID2")), s(v("SkladID2")), kolicine)
+                    Else
+                        For Each k In kolicine
+                            Dim sifra = k.Item1
+                            Dim c = cjenovnik.FirstOrDefault(Function(x) s(x("SKC_SKLADISTE")) = s(v("Skladiste")) AndAlso s(x("SKC_SIFRA")) = sifra)
+                            Dim n = NovaStavka(robno, CInt(v("ZagID")), sifra)
+                            Dim a = ArtikalRobno(firma, sifra)
+                            For Each par In {({"RMS_NC", "SKC_NC"}), ({"RMS_VPC", "SKC_CIJENABEZ"}), ({"RMS_MPC", "SKC_CIJENASA"})}
+                                n(par(0)) = If(c Is Nothing OrElse IsDBNull(c(par(1))), 0D, CDec(c(par(1))))
+                            Next
+                            n("RMS_TARIFA") = Tekst(a.Item1, "ART_TARIFA") : n("RMS_POREZPOS") = a.Item3 : n("RMS_GARANCIJA") = k.Item2.ToString(Globalization.CultureInfo.InvariantCulture)
+                        Next
+                        KnjigaInventure(firma, robno, CInt(v("ZagID")), s(v("Skladiste")), CDate(v("Datum_NaDan")).Date, True)
+                    End If
+                    Return Odgovor(op, New Dictionary(Of String, Object) From {{"SMessgae", If(nema.Count = 0, "", "Ne postoje barkodovi:|" & String.Join("|", nema))}, {"odgovor", 0}})
+                Case "Prijenosnice_OsvjeziNC", "Sigurica_NC", "UprosjecenjeNC_Uprosjeci"
+                    ' The purchase prices made anew: a transfer's lines take the issuing warehouse's price list NC, their incoming lines
+                    ' (RMS_OTACID) the same (Prijenosnice_OsvjeziNC); every price takes its article's average NC of all the kept
+                    ' calculations' lines in (Sigurica_NC, UprosjecenjeNC's "all price lists"); the order's lines sent (RMS_ID) take
+                    ' their new NC (NOVA_NC) and, when asked, VPC, and with AzururajNC their warehouse's price list the NC
+                    ' (UprosjecenjeNC_Uprosjeci). Each changed line's margin and values follow its quantity.
+                    Dim nove As New List(Of Tuple(Of DataRow, Decimal, Object))
+                    Select Case op.Name
+                        Case "Prijenosnice_OsvjeziNC"
+                            For Each r In stavke(v("ZagID"))
+                                Dim c = cjenovnik.FirstOrDefault(Function(x) s(x("SKC_SKLADISTE")) = s(v("Sklad1")) AndAlso s(x("SKC_SIFRA")) = s(r("RMS_SIFRA")))
+                                If c Is Nothing OrElse IsDBNull(c("SKC_NC")) Then Continue For
+                                nove.Add(Tuple.Create(r, CDec(c("SKC_NC")), CObj(Nothing)))
+                                Dim u = sta.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) s(x("RMS_ID")) = s(r("RMS_OTACID")) AndAlso s(x("RMZ_ID")) = s(v("ZagID2")))
+                                If u IsNot Nothing Then nove.Add(Tuple.Create(u, CDec(c("SKC_NC")), CObj(Nothing)))
+                            Next
+                        Case "Sigurica_NC"
+                            Dim ulazi = RobneLinije(zag, sta).Where(Function(l) s(l.Item1("RMZ_VD")).StartsWith("6")).ToList()
+                            For Each c In cjenovnik
+                                Dim svoje = ulazi.Where(Function(l) s(l.Item2("RMS_SIFRA")) = s(c("SKC_SIFRA"))).ToList()
+                                Dim kol = svoje.Sum(Function(l) If(IsDBNull(l.Item2("RMS_ULAZ")), 0D, CDec(l.Item2("RMS_ULAZ"))))
+                                If kol <> 0D Then c("SKC_NC") = Math.Round(svoje.Sum(Function(l) If(IsDBNull(l.Item2("RMS_ULAZNV")), 0D, CDec(l.Item2("RMS_ULAZNV")))) / kol, 6)
+                            Next
+                        Case Else
+                            For Each r As DataRow In CType(v("DS"), DataSet).Tables(0).Rows
+                                Dim l = sta.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) s(x("RMS_ID")) = s(r("RMS_ID")))
+                                If l Is Nothing Then Continue For
+                                nove.Add(Tuple.Create(l, CDec(r("NOVA_NC")), If(CBool(v("AzurirajVPC")), r("VPC"), Nothing)))
+                                Dim z = zaglavlje(l("RMZ_ID"))
+                                If CBool(v("AzururajNC")) AndAlso z IsNot Nothing Then
+                                    For Each c In cjenovnik.Where(Function(x) s(x("SKC_SKLADISTE")) = s(z("RMZ_SKLADISTE")) AndAlso s(x("SKC_SIFRA")) = s(l("RMS_SIFRA")))
+                                        c("SKC_NC") = r("NOVA_NC")
+                                    Next
+                                End If
+                            Next
+                    End Select
+                    For Each n In nove
+                        Dim r = n.Item1
+                        r("RMS_NC") = n.Item2
+                        If n.Item3 IsNot Nothing AndAlso Not IsDBNull(n.Item3) Then r("RMS_VPC") = n.Item3
+                        r("RMS_MARZA") = If(IsDBNull(r("RMS_VPC")), 0D, CDec(r("RMS_VPC"))) - n.Item2
+                        For Each strana In {"ULAZ", "IZLAZ"}
+                            Dim kol = If(IsDBNull(r("RMS_" & strana)), 0D, CDec(r("RMS_" & strana)))
+                            r("RMS_" & strana & "NV") = Math.Round(kol * n.Item2, 2) : r("RMS_" & strana & "MARZAV") = Math.Round(kol * CDec(r("RMS_MARZA")), 2)
+                            If n.Item3 IsNot Nothing AndAlso Not IsDBNull(n.Item3) Then r("RMS_" & strana & "VPV") = Math.Round(kol * CDec(r("RMS_VPC")), 2)
+                        Next
+                    Next
+                    Return If(op.Name = "UprosjecenjeNC_Uprosjeci", New Dictionary(Of String, Object) From {{"", ""}, {"sMessage", ""}}, gotovo(""))
                 Case "Prijenosnice_PopulateInventureZaServis", "PomocniDokumenti_PopulateZaCjenovnikServis"
                     ' The warehouse's kept inventories (kinds 8x), or its auxiliary documents, to pick one from (ResponseForm).
                     Dim t As New DataTable("Dokumenti")
@@ -609,28 +685,7 @@ Partial Public Class Store
                     kolicine.Add(Tuple.Create(Convert.ToString(r("RMS_SIFRA")), -CDec(r("RMS_ULAZ")), CObj(Nothing)))
                 Next
         End Select
-        Dim iznos = Function(r As DataRow, k As String) If(r Is Nothing OrElse IsDBNull(r(k)), 0D, CDec(r(k)))
-        Dim cijene = {"RMS_NC", "RMS_MARZA", "RMS_VPC", "RMS_POREZ", "RMS_MPC"}, vrijednosti = {"NV", "MARZAV", "VPV", "POREZV", "MPV"}
-        For Each k In kolicine
-            Dim sifra = k.Item1
-            Dim a = ArtikalRobno(firma, sifra)
-            Dim strane As New List(Of DataRow)
-            For Each strana In {Tuple.Create(CInt(ulaz("ZagID1")), sklad1, "IZLAZ"), Tuple.Create(CInt(ulaz("ZagID2")), sklad2, "ULAZ")}
-                Dim skladiste = strana.Item2
-                Dim c = Redovi(Kept(firma, "SkladCijene_Stream", False)).FirstOrDefault(Function(x) Convert.ToString(x("SKC_SKLADISTE")) = skladiste AndAlso Convert.ToString(x("SKC_SIFRA")) = sifra)
-                Dim n = NovaStavka(robno, strana.Item1, sifra)
-                n("RMS_NC") = If(k.Item3 Is Nothing OrElse IsDBNull(k.Item3), iznos(c, "SKC_NC"), CDec(k.Item3))
-                n("RMS_VPC") = iznos(c, "SKC_CIJENABEZ") : n("RMS_MPC") = iznos(c, "SKC_CIJENASA")
-                n("RMS_MARZA") = CDec(n("RMS_VPC")) - CDec(n("RMS_NC")) : n("RMS_POREZ") = CDec(n("RMS_MPC")) - CDec(n("RMS_VPC"))
-                n("RMS_TARIFA") = Tekst(a.Item1, "ART_TARIFA") : n("RMS_POREZPOS") = a.Item3
-                n("RMS_" & strana.Item3) = k.Item2
-                For i = 0 To cijene.Length - 1
-                    n("RMS_" & strana.Item3 & vrijednosti(i)) = Math.Round(k.Item2 * CDec(n(cijene(i))), 2)
-                Next
-                strane.Add(n)
-            Next
-            strane(0)("RMS_OTACID") = strane(1)("RMS_ID") : strane(1)("RMS_OTACID") = strane(0)("RMS_ID")
-        Next
+        PrijenosStavke(firma, robno, CInt(ulaz("ZagID1")), sklad1, CInt(ulaz("ZagID2")), sklad2, kolicine)
         Return ""
     End Function
 
@@ -710,5 +765,32 @@ Partial Public Class Store
         t.Columns.Add("CD_DATUM", GetType(Date))
         Return t
     End Function
+
+    ''' <summary>A transfer's lines of the codes and quantities (and NC, when one is given): each an issuing line out at the issuing
+    ''' warehouse's prices and its incoming line in at the receiving warehouse's, each naming the other (RMS_OTACID).</summary>
+    Private Sub PrijenosStavke(firma As String, robno As DataSet, zag1 As Integer, sklad1 As String, zag2 As Integer, sklad2 As String, kolicine As List(Of Tuple(Of String, Decimal, Object)))
+        Dim iznos = Function(r As DataRow, k As String) If(r Is Nothing OrElse IsDBNull(r(k)), 0D, CDec(r(k)))
+        Dim poljaCijena = {"RMS_NC", "RMS_MARZA", "RMS_VPC", "RMS_POREZ", "RMS_MPC"}, vrijednosti = {"NV", "MARZAV", "VPV", "POREZV", "MPV"}
+        For Each k In kolicine
+            Dim sifra = k.Item1
+            Dim a = ArtikalRobno(firma, sifra)
+            Dim strane As New List(Of DataRow)
+            For Each strana In {Tuple.Create(zag1, sklad1, "IZLAZ"), Tuple.Create(zag2, sklad2, "ULAZ")}
+                Dim skladiste = strana.Item2
+                Dim c = Redovi(Kept(firma, "SkladCijene_Stream", False)).FirstOrDefault(Function(x) Convert.ToString(x("SKC_SKLADISTE")) = skladiste AndAlso Convert.ToString(x("SKC_SIFRA")) = sifra)
+                Dim n = NovaStavka(robno, strana.Item1, sifra)
+                n("RMS_NC") = If(k.Item3 Is Nothing OrElse IsDBNull(k.Item3), iznos(c, "SKC_NC"), CDec(k.Item3))
+                n("RMS_VPC") = iznos(c, "SKC_CIJENABEZ") : n("RMS_MPC") = iznos(c, "SKC_CIJENASA")
+                n("RMS_MARZA") = CDec(n("RMS_VPC")) - CDec(n("RMS_NC")) : n("RMS_POREZ") = CDec(n("RMS_MPC")) - CDec(n("RMS_VPC"))
+                n("RMS_TARIFA") = Tekst(a.Item1, "ART_TARIFA") : n("RMS_POREZPOS") = a.Item3
+                n("RMS_" & strana.Item3) = k.Item2
+                For i = 0 To poljaCijena.Length - 1
+                    n("RMS_" & strana.Item3 & vrijednosti(i)) = Math.Round(k.Item2 * CDec(n(poljaCijena(i))), 2)
+                Next
+                strane.Add(n)
+            Next
+            strane(0)("RMS_OTACID") = strane(1)("RMS_ID") : strane(1)("RMS_OTACID") = strane(0)("RMS_ID")
+        Next
+    End Sub
 
 End Class
