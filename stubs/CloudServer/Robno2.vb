@@ -301,10 +301,13 @@ Partial Public Class Store
                             Next
                             Uvezi(t, redovi, {"CD_DOBAVLJAC", "CD_KATBR"}, True, True)
                         Case "Refresh_CjenovniciDobav_Stream", "Refresh_CjenovniciDobav_Jedan"
+                            ' With the supplier's name (Dobavljac), which the screens sort their views of it by.
                             Dim pogled As New DataSet("CjenovniciDobav")
                             pogled.Tables.Add(t.Clone())
+                            pogled.Tables(0).Columns.Add("Dobavljac")
                             For Each r In t.Rows.Cast(Of DataRow)().Where(Function(x) op.Name.EndsWith("Stream") OrElse {"", "%"}.Contains(s(v("Dobav"))) OrElse s(x("CD_DOBAVLJAC")) = s(v("Dobav")))
                                 pogled.Tables(0).ImportRow(r)
+                                pogled.Tables(0).Rows(pogled.Tables(0).Rows.Count - 1)("Dobavljac") = Tekst(Red(firma, "Partneri", "P_SIFRA", r("CD_DOBAVLJAC")), "P_NAZIV")
                             Next
                             Return Procitano(op, ulaz, pogled)
                         Case "CjenDobavljaca_PopulateCBO"
