@@ -103,7 +103,7 @@ Partial Public Class Store
                             Case Else : If s(c("SKC_SKLADISTE")) = s(v("SkladID")) AndAlso svoje.Sum(Function(l) Kolicina(l.Item2)) = 0D Then c("SKC_AKTIVNO") = False
                         End Select
                     Next
-                    Return If(op.Name.EndsWith("NaStanju"), New Dictionary(Of String, Object) From {{"", Paket(New DataTable("ZaAktivaciju"))}}, gotovo(""))
+                    Return If(op.Name = "Cjenovnik_Aktiviraj_VratiKoImaNaStanju", New Dictionary(Of String, Object) From {{"", Paket(New DataTable("ZaAktivaciju"))}}, gotovo(""))
                 Case "OsvjeziStatusAktivno"
                     ' The article's prices in the warehouse (0: every warehouse) made active or not.
                     For Each c In cjenovnik.Where(Function(x) s(x("SKC_SIFRA")) = s(v("Artikal")) AndAlso (CInt(v("Skladiste")) = 0 OrElse s(x("SKC_SKLADISTE")) = s(v("Skladiste"))))
@@ -187,7 +187,7 @@ Partial Public Class Store
                     Next
                     Return gotovo("")
                 Case "Inventure_DodavanjeKnjigovodstvenihSifri", "Inventure_SpajanjeSifriAzuriranjeStanja"
-                    Return gotovo(KnjigaInventure(firma, robno, CInt(v("ZagID")), s(v("Skladiste")), CDate(v("NaDan")).Date, op.Name.StartsWith("Inventure_Spajanje")))
+                    Return gotovo(KnjigaInventure(firma, robno, CInt(v("ZagID")), s(v("Skladiste")), CDate(v("NaDan")).Date, op.Name = "Inventure_SpajanjeSifriAzuriranjeStanja"))
                 Case "Revalorizacija_PopulateGrid"
                     Return New Dictionary(Of String, Object) From {{"", Revalorizacija(firma, robno, s(v("Sklad")), CDate(v("OdDat")).Date, CDate(v("Datum")).Date)}, {"sMessage", ""}}
                 Case "Revalorizacija"
@@ -227,7 +227,7 @@ Partial Public Class Store
                     ' A sheet's rows (RMUpitnaImportExcel, BarCodeManager's CSV) in the columns of the code list: the articles by
                     ' ART_SIFRA, the groups by AGP_NAZIV (a new one under the next AGP_ID), the barcodes by ART_BARKOD; Nacin 0 adds
                     ' new ones, 1 updates the kept ones (the barcodes: both).
-                    Dim porodica = If(op.Name.StartsWith("Barkodovi"), "BarKode", If(op.Name.StartsWith("ArtikliGrupe"), "GrupeArtikala", "Artikli"))
+                    Dim porodica = If(op.Name = "Barkodovi_ImportDT", "BarKode", If(op.Name = "ArtikliGrupe_ImportExcel_Novi", "GrupeArtikala", "Artikli"))
                     Dim nacin = If(porodica = "BarKode", -1, CInt(v("Nacin")))
                     Dim t = Kept(firma, porodica, True).Tables(0)
                     Uvezi(t, CType(v("DS"), DataSet).Tables(0), {If(porodica = "BarKode", "ART_BARKOD", If(porodica = "Artikli", "ART_SIFRA", "AGP_NAZIV"))}, nacin <> 1, nacin <> 0)
@@ -305,7 +305,7 @@ Partial Public Class Store
                             Dim pogled As New DataSet("CjenovniciDobav")
                             pogled.Tables.Add(t.Clone())
                             pogled.Tables(0).Columns.Add("Dobavljac")
-                            For Each r In t.Rows.Cast(Of DataRow)().Where(Function(x) op.Name.EndsWith("Stream") OrElse {"", "%"}.Contains(s(v("Dobav"))) OrElse s(x("CD_DOBAVLJAC")) = s(v("Dobav")))
+                            For Each r In t.Rows.Cast(Of DataRow)().Where(Function(x) op.Name = "Refresh_CjenovniciDobav_Stream" OrElse {"", "%"}.Contains(s(v("Dobav"))) OrElse s(x("CD_DOBAVLJAC")) = s(v("Dobav")))
                                 pogled.Tables(0).ImportRow(r)
                                 pogled.Tables(0).Rows(pogled.Tables(0).Rows.Count - 1)("Dobavljac") = Tekst(Red(firma, "Partneri", "P_SIFRA", r("CD_DOBAVLJAC")), "P_NAZIV")
                             Next
@@ -352,7 +352,7 @@ Partial Public Class Store
                         Dim bk = kodovi.FirstOrDefault(Function(x) s(x("ART_BARKOD")) = s(r("BARKOD")))
                         If bk Is Nothing Then nema.Add(s(r("BARKOD"))) Else kolicine.Add(Tuple.Create(s(bk("ART_SIFRA")), CDec(r("KOL")), CObj(Nothing)))
                     Next
-                    If op.Name.StartsWith("Prijenosnice") Then
+                    If op.Name = "Prijenosnice_MobilniCitaci" Then
                         PrijenosStavke(firma, robno, CInt(v("ZagID")), s(v("Skladiste")), CInt(v("ZagID2")), s(v("SkladID2")), kolicine)
                     Else
                         For Each k In kolicine
@@ -421,7 +421,7 @@ Partial Public Class Store
                     Dim t As New DataTable("Dokumenti")
                     t.Columns.Add("RMZ_ID", GetType(Integer)) : t.Columns.Add("RMZ_DOK") : t.Columns.Add("RMZ_DATDOK", GetType(Date)) : t.Columns.Add("P_NAZIV")
                     Dim partner = Function(sifra As Object) Tekst(Red(firma, "Partneri", "P_SIFRA", sifra), "P_NAZIV")
-                    If op.Name.StartsWith("Prijenosnice") Then
+                    If op.Name = "Prijenosnice_PopulateInventureZaServis" Then
                         For Each z In zag.Rows.Cast(Of DataRow)().Where(Function(x) s(x("RMZ_SKLADISTE")) = s(v("ID")) AndAlso s(x("RMZ_VD")).Length = 2 AndAlso s(x("RMZ_VD")).StartsWith("8")).OrderBy(Function(x) CInt(x("RMZ_ID")))
                             t.Rows.Add(z("RMZ_ID"), z("RMZ_DOK"), z("RMZ_DATDOK"), partner(z("RMZ_PARTNER")))
                         Next

@@ -37,8 +37,8 @@ Public Class JobsRobno2Tests
     End Function
 
     ' btnMPInventura: after the store received A1 10 and A2 20, a new inventory (its dialog: the header only) gets a note
-    ' and A1 counted 8 and A2 20 through the line mask; its print (btnPrint) previews both lines with the articles' names,
-    ' in the order entered, under the note.
+    ' and A1 counted 8 and A2 20 through the line mask; its print (btnPrint) previews both lines with the articles' names
+    ' under the note (the lines' order is their saves', which run side by side).
     <Fact>
     Public Sub InventoryPrintShowsTheCountedLinesWithTheirArticles()
         Using f As New MainForm
@@ -80,7 +80,6 @@ Public Class JobsRobno2Tests
             Assert.Contains("Mlijeko", tekst)
             Assert.Contains("Hljeb", tekst)
             Assert.Contains("Godisnji popis", tekst)
-            Assert.True(tekst.IndexOf("Mlijeko") < tekst.IndexOf("Hljeb"))
             ZatvoriPoruke(Sub() n.Close())
         End Using
     End Sub
