@@ -68,8 +68,11 @@ Partial Public Class Store
                     Dim broj = t.Rows.Cast(Of DataRow)().Where(Function(r) Convert.ToString(r("RMZ_SKLADISTE")) = CStr(skladiste) AndAlso Convert.ToString(r("RMZ_VD")) = CStr(vd)).Count() + 1
                     Dim red = t.NewRow()
                     red("RMZ_ID") = id : red("RMZ_SKLADISTE") = skladiste : red("RMZ_DOK") = CStr(broj) : red("RMZ_DATDOK") = vrijednost("Datum") : red("RMZ_VD") = vd : red("RMZ_OBRJED") = If(vrijednost("ObrJed"), "")
-                    ' Its account text empty, not missing: the labels' print reads it as a string (NivelacijaForm myTKM).
-                    If t.Columns.Contains("RMZ_TKM") Then red("RMZ_TKM") = ""
+                    ' Its account text and note empty, not missing: the labels' print reads the one (NivelacijaForm myTKM), the
+                    ' inventory's print the other (InventuraForm.Printaj) as a string.
+                    For Each k In {"RMZ_TKM", "RMZ_NAPOMENA"}.Where(Function(x) t.Columns.Contains(x))
+                        red(k) = ""
+                    Next
                     t.Rows.Add(red)
                     ' The lines: the codes sent (kind 2) or every code of the warehouse's price list (kind 1).
                     Dim vrsta = CInt(If(vrijednost("Vrsta_0SamoZaglavlje_1SveSifre_2NizSifriDT"), vrijednost("Vrsta_1SveSifre_2NizSifriDT")))
