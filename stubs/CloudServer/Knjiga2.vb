@@ -29,12 +29,12 @@ Partial Public Class Store
         If op.Contract <> "ICloudGK" Then Return Nothing
         Select Case op.Name
             Case "ProvjeraDatumaNaloga", "ProvjeraDatumaNaloga_Stalna", "PromjeniDatumNaloga", "PromjeniDatumNaloga_Stalna"
-                Dim ss = op.Name.EndsWith("_Stalna")
+                Dim ss = op.Name = "ProvjeraDatumaNaloga_Stalna" OrElse op.Name = "PromjeniDatumNaloga_Stalna"
                 Dim p = If(ss, "SSM_", "GKM_")
                 Dim datum = CDate(ulaz("kontrolniDatum")).Date
                 SyncLock _lock
                     Dim nalog = LinijeNaloga(firma, If(ss, "SSStavke", "GKStavke"), p, s("VN"), s("Nalog"), CInt(If(ss, ulaz("Godina"), ulaz("GODINA"))))
-                    If op.Name.StartsWith("Provjera") Then Return New Dictionary(Of String, Object) From {{"", nalog.Any(Function(r) CDate(r(p & "DATNALOG")).Date <> datum)}, {"sMessage", ""}}
+                    If op.Name.Contains("Provjera") Then Return New Dictionary(Of String, Object) From {{"", nalog.Any(Function(r) CDate(r(p & "DATNALOG")).Date <> datum)}, {"sMessage", ""}}
                     For Each r In nalog
                         r(p & "DATNALOG") = datum
                         If r.Table.Columns.Contains(p & "GODINA") Then r(p & "GODINA") = CShort(datum.Year)
