@@ -5,8 +5,8 @@ Imports LineWin
 
 ' The ledger's checks, actions and prints that the stand-in cloud server works out from the kept lines
 ' (stubs/CloudServer/Knjiga2.vb), as the program runs them: an order's date changed from the entry screen, a supplier's
-' document posted twice, the cash order's report, the business years' lock, the fixed-asset journal's years and
-' take-back, the service invoices' take-back and the VAT book's D-PDV mark. The code lists are the posting tests' seed
+' document posted twice, a journal line's sides swapped, the cash order's report, the business years' lock, the
+' fixed-asset journal's years and take-back, the service invoices' take-back and the VAT book's D-PDV mark. The code lists are the posting tests' seed
 ' (JobsKnjizenjeTests.Podaci); the ledger lines are posted through the journal's own save or the program's screens.
 Public Class JobsKnjiga2Tests
     Implements IDisposable
@@ -83,6 +83,27 @@ Public Class JobsKnjiga2Tests
         Finally
             GL_PRO = pro
         End Try
+    End Sub
+
+    ' A journal line's sides swapped from the journal's menu (debit 100 becomes credit -100): the journal opened again
+    ' shows the line so.
+    <Fact>
+    Public Sub SwappedSidesOfAJournalLineAreKept()
+        JobsGKTests.SifreZaNalog()
+        JobsGKUpitTests.Konta({"2020", "Kupci u zemlji", ""}, {"4320", "Dobavljaci u zemlji", ""})
+        JobsGKUpitTests.Knjizi({"10", "1", G, "3", "15", "2020", "", "", "100", "0"}, {"10", "1", G, "3", "15", "4320", "", "", "0", "100"})
+        Using f As New MainForm
+            Dim strane = Function(d As GKDnevniForm) Enumerable.Range(0, d.GView.RowCount).Select(Function(i) CStr(d.GView.GetRowCellValue(i, d.colGKM_KONTO)) & ":" & CDec(d.GView.GetRowCellValue(i, d.colGKM_DUGUJE)).ToString("0") & "/" & CDec(d.GView.GetRowCellValue(i, d.colGKM_POTRAZUJE)).ToString("0")).OrderBy(Function(x) x).ToArray()
+            Dim dn = JobsGKUpitTests.Prikazi(Of GKDnevniForm)(f, f.GKUnosPodataka)
+            Assert.True(SacekajDok(Function() dn.GView.RowCount = 2))
+            dn.GView.FocusedRowHandle = Enumerable.Range(0, 2).Single(Function(i) CStr(dn.GView.GetRowCellValue(i, dn.colGKM_KONTO)) = "2020")
+            dn.cm_suprotno.PerformClick()
+            dn.Close()
+            dn = JobsGKUpitTests.Prikazi(Of GKDnevniForm)(f, f.GKUnosPodataka)
+            Assert.True(SacekajDok(Function() dn.GView.RowCount = 2))
+            Assert.Equal({"2020:0/-100", "4320:0/100"}, strane(dn))
+            dn.Close()
+        End Using
     End Sub
 
     ' The supplier P1's invoice R-5 is posted on order 10-1 (4320 credit); a new credit line of the same document and
