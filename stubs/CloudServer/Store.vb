@@ -257,6 +257,17 @@ Partial Public Class Store
         If servisni IsNot Nothing Then Return servisni
         ' The ledger's lines (CloudGK): SnimiStavku keeps them and PopulateGrid reads the same family.
         If op.Contract = "ICloudGK" AndAlso {"SnimiStavku", "PopulateGrid"}.Contains(op.Name) Then porodica = "GKStavke"
+        ' An order's lines are those of its kind, number and year (the year of the order's date, as the orders' list gives it).
+        If op.Contract = "ICloudGK" AndAlso op.Name = "PopulateGrid" Then
+            SyncLock _lock
+                Dim stavke = NapraviPogled(Kept(firma, porodica, False), porodica, New List(Of KeyValuePair(Of String, Object)), Nothing)
+                For Each r In stavke.Tables(0).Rows.Cast(Of DataRow)().Where(Function(x) Not (Tekst(x, "GKM_VN") = Convert.ToString(ulaz("VN")) AndAlso Tekst(x, "GKM_NALOG") = Convert.ToString(ulaz("Nalog")) AndAlso
+                                                                                     (IsDBNull(x("GKM_DATNALOG")) OrElse CDate(x("GKM_DATNALOG")).Year = CInt(ulaz("Godina"))))).ToList()
+                    stavke.Tables(0).Rows.Remove(r)
+                Next
+                Return Procitano(op, ulaz, stavke)
+            End SyncLock
+        End If
         ' The due documents, the compensations and the cessions, from the kept lines (Zatvaranja.vb).
         Dim zatvaranje = Zatvaranja(op, firma, ulaz) : If zatvaranje IsNot Nothing Then Return zatvaranje
         Dim izvjestaj3 = Izvjestaji3(op, firma, ulaz) : If izvjestaj3 IsNot Nothing Then Return izvjestaj3 ' the closing report of partners' documents (Izvjestaji3.vb)
