@@ -190,6 +190,65 @@ Partial Public Class Store
                                    Tekst(z, "RMZ_REAL_UGOVORID"), linije.Sum(Function(x) broj(x, "RMS_IZLAZVPV")), linije.Sum(Function(x) broj(x, "RMS_IZLAZMPV")))
                     Next
                     Return Odgovor(op, New Dictionary(Of String, Object) From {{"XDT", t}, {"sOdgovor", ""}})
+                Case "Fakture_ImportServis"
+                    ' The program's invoice file (as xxForma writes its sample, DataSet "Fakture"): each header of "Zaglavlja" a new
+                    ' goods header, each line of "Stavke" with its zagid a line of it; an unknown buyer or code refuses the file.
+                    Dim fajl = CType(v("DS"), DataSet)
+                    If fajl Is Nothing OrElse Not fajl.Tables.Contains("Zaglavlja") OrElse Not fajl.Tables.Contains("Stavke") Then Return New Dictionary(Of String, Object) From {{"", "Nema tabela Zaglavlja i Stavke"}}
+                    Dim zaglavlja = fajl.Tables("Zaglavlja").Rows.Cast(Of DataRow)().ToList(), stavke = fajl.Tables("Stavke").Rows.Cast(Of DataRow)().ToList()
+                    Dim nema = zaglavlja.Select(Function(r) s(r("kupac"))).Where(Function(x) Red(firma, "Partneri", "P_SIFRA", x) Is Nothing).
+                        Concat(stavke.Select(Function(r) s(r("sifra"))).Where(Function(x) Red(firma, "Artikli", "ART_SIFRA", x) Is Nothing)).Distinct().ToList()
+                    If nema.Count > 0 Then Return New Dictionary(Of String, Object) From {{"", "Nema partnera ili artikla: " & String.Join(", ", nema)}}
+                    Dim prenesi = Sub(iz As DataRow, u As DataRow, parovi As String())
+                                      For i = 0 To parovi.Length - 1 Step 2
+                                          If iz.Table.Columns.Contains(parovi(i)) AndAlso u.Table.Columns.Contains(parovi(i + 1)) AndAlso Not IsDBNull(iz(parovi(i))) Then u(parovi(i + 1)) = iz(parovi(i))
+                                      Next
+                                  End Sub
+                    For Each z In zaglavlja
+                        Dim n = zag.NewRow()
+                        n("RMZ_ID") = NajveciId(robno) + 1
+                        prenesi(z, n, {"skladiste", "RMZ_SKLADISTE", "datumdokumenta", "RMZ_DATDOK", "brojdokumenta", "RMZ_DOK", "obracunskajedinica", "RMZ_OBRJED", "vrstadokumenta", "RMZ_VD", "podvd", "RMZ_PodVD",
+                                       "napomena", "RMZ_NAPOMENA", "kupac", "RMZ_PARTNER", "primalac", "RMZ_PRIMALAC", "dpo", "RMZ_DPO", "bf", "RMZ_BF", "rf", "RMZ_RF"})
+                        zag.Rows.Add(n)
+                        For Each st In stavke.Where(Function(x) s(x("zagid")) = s(z("zagid")))
+                            Dim r = sta.NewRow()
+                            r("RMS_ID") = NajveciId(robno) + 1 : r("RMZ_ID") = n("RMZ_ID")
+                            prenesi(st, r, {"sifra", "RMS_SIFRA", "izlaz", "RMS_IZLAZ", "vpc", "RMS_VPC", "mpc", "RMS_MPC", "tarifa", "RMS_TARIFA", "popustpos", "RMS_POPUSTPOS", "dodatniopis", "RMS_DODATNIOPIS"})
+                            ' The values out after the line's discount; the tax is their difference.
+                            Dim udio = broj(st, "izlaz") * (1 - broj(st, "popustpos") / 100)
+                            r("RMS_IZLAZVPV") = Math.Round(udio * broj(st, "vpc"), 2) : r("RMS_IZLAZMPV") = Math.Round(udio * broj(st, "mpc"), 2)
+                            r("RMS_IZLAZPOREZV") = CDec(r("RMS_IZLAZMPV")) - CDec(r("RMS_IZLAZVPV"))
+                            sta.Rows.Add(r)
+                        Next
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", ""}}
+                Case "Report_ProizvedeniArtikli"
+                    ' The products of the kept work orders (kind 95) of the warehouses sent dated in the period, each with its
+                    ' order's number and date, its quantity in and the warehouse's prices (the columns RMProizvedeniArtikliReport binds).
+                    Dim t = ispis.Tables.Add("RobnoTablica")
+                    For Each k In {"SKLADISTE", "SKLADISTENAZIV", "SIFRA", "NAZIV", "JM", "BROJ"}
+                        t.Columns.Add(k)
+                    Next
+                    t.Columns.Add("DATUM", GetType(Date))
+                    For Each k In {"KOLICINA", "NC", "MARZA", "VPC", "POREZ", "MPC", "VRIJEDNOST"}
+                        t.Columns.Add(k, GetType(Decimal))
+                    Next
+                    Dim skladista = s(v("Skladista")).Split(","c).Select(Function(x) x.Trim()).ToList()
+                    Dim proizvodi = If(robno.Tables("tblRNProizvodi"), New DataTable())
+                    Dim nalozi = zag.Rows.Cast(Of DataRow)().Where(Function(z) s(z("RMZ_VD")) = "95" AndAlso skladista.Contains(s(z("RMZ_SKLADISTE"))) AndAlso Not IsDBNull(z("RMZ_DATDOK")) AndAlso
+                                                                        CDate(z("RMZ_DATDOK")).Date >= CDate(v("OdDat")).Date AndAlso CDate(z("RMZ_DATDOK")).Date <= CDate(v("DoDat")).Date)
+                    ' An order's products are kept once for its parent: the parent's own header (else its first) names them.
+                    For Each z In nalozi.GroupBy(Function(x) s(x("RMZ_OTAC_ID"))).Select(Function(g) If(g.FirstOrDefault(Function(x) s(x("RMZ_ID")) = g.Key), g.First()))
+                        If Not proizvodi.Columns.Contains("RMZ_OTAC_ID") Then Exit For
+                        For Each p In proizvodi.Select("RMZ_OTAC_ID = " & CInt(z("RMZ_OTAC_ID")), "RMS_ID")
+                            Dim c = svi("SkladCijene_Stream").FirstOrDefault(Function(x) s(x("SKC_SKLADISTE")) = s(z("RMZ_SKLADISTE")) AndAlso s(x("SKC_SIFRA")) = s(p("RMS_SIFRA")))
+                            Dim a = Red(firma, "Artikli", "ART_SIFRA", p("RMS_SIFRA"))
+                            Dim kolicina = broj(p, "RMS_ULAZ"), nc = broj(c, "SKC_NC"), vpc = broj(c, "SKC_CIJENABEZ"), mpc = broj(c, "SKC_CIJENASA")
+                            t.Rows.Add(z("RMZ_SKLADISTE"), naziv("Sklad", "SKL_ID", z("RMZ_SKLADISTE"), "SKL_NAZIV"), p("RMS_SIFRA"), Tekst(a, "ART_NAZIV"), Tekst(a, "ART_JM"), z("RMZ_DOK"), z("RMZ_DATDOK"),
+                                       kolicina, nc, vpc - nc, vpc, mpc - vpc, mpc, kolicina * mpc)
+                        Next
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", ispis}}
                 Case Else
                     Return Nothing
             End Select

@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Reflection
 Imports System.Windows.Forms
 Imports LineWin
 
@@ -180,6 +181,111 @@ Public Class JobsHotel5Tests
             JobsHotelTests.SacekajUcitavanja()
             ZatvoriPoruke(Sub() r.Close())
         End Using
+    End Sub
+
+    ' The produced articles (PRO page btnPROPrizvedeniArtikli -> RMPrometArtikalaUpitna, print RMProizvedeniArtikliReport,
+    ' Report_ProizvedeniArtikli): a work order of production warehouse 3 saved with product A1 10 prints A1 under its
+    ' warehouse with its retail value there (10 x 11.70).
+    <Fact>
+    Public Sub ProducedArticlesPrintShowsTheWorkOrdersProduct()
+        Pokreni(Proizvodnja())
+        JobsAlatiTests.Sifre()
+        classTarife.QueueTarife(1)
+        GL_ROBNO = 1
+        GL_PRO = 1
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim r = JobsAlatiTests.Pokreni(Of RadniNalogForm)(f, f.rpPRO, f.btnPRORadniNalozi)
+            Sacekaj(5)
+            Assert.True(JobsProizvodnjaTests.Ucitan(r))
+            ZatvoriPoruke(Sub() Klik(r.btnNovoZaglavlje))
+            r.LookUpSkladistaNa.EditValue = 3S
+            Assert.Equal(1, JobsProizvodnjaTests.Proizvodi(Sub() Klik(r.btnNoviArtikal), "A1", 10D))
+            r.txtBroj.Text = "7"
+            Assert.True(JobsProizvodnjaTests.Ucitan(r))
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(r.btnSnimiZag)))
+            Assert.True(SacekajDok(Function() r.GVZag.RowCount = 1 AndAlso CInt(r.GVZag.GetRowCellValue(0, r.colRMZ_ID)) > 0))
+            JobsHotelTests.SacekajUcitavanja()
+            ZatvoriPoruke(Sub() r.Close())
+            Dim p = Otvori(Of RMPrometArtikalaUpitna)(f, f.rpPRO, f.btnPROPrizvedeniArtikli)
+            JobsDokumenti2Tests.Ucitana(p)
+            Dim tekst = JobsBezMenija2Tests.TekstPregleda(Sub() Klik(p.btnPrintaj))
+            For Each vrijednost In {"Pogon proizvodnje", "A1", "Mlijeko", FormatNumber(117, 2)}
+                Assert.Contains(vrijednost, tekst)
+            Next
+            ZatvoriPoruke(Sub() p.Close())
+        End Using
+    End Sub
+
+    ''' <summary>Runs the call; the file dialog it opens gets the path and its Open button, any other modal window is closed.</summary>
+    Private Shared Sub IzaberiDatoteku(ByVal dijalog As FileDialog, ByVal putanja As String, ByVal poziv As Action)
+        Dim polje = Function(ime As String) CType(GetType(FileDialog).GetField(ime, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dijalog), Control)
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim m = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal)
+                                   If m Is Nothing Then Exit Sub
+                                   If polje("fileNameComboBox") IsNot Nothing AndAlso polje("fileNameComboBox").FindForm() Is m Then
+                                       polje("fileNameComboBox").Text = putanja
+                                       CType(polje("openSaveButton"), Button).PerformClick()
+                                   Else
+                                       m.Close()
+                                   End If
+                               End Sub
+            t.Start()
+            poziv()
+            t.Stop()
+        End Using
+    End Sub
+
+    ' An invoices' file imported (VP page FaktureForm, import menu "Import faktura", Fakture_ImportServis) in the program's
+    ' own format (headers "Zaglavlja" and lines "Stavke" by zagid, as xxForma writes its sample file): beside an invoice
+    ' made from an order, the file's invoice 77/26 of buyer K1 is listed with its two lines and their values.
+    <Fact>
+    Public Sub InvoiceImportedFromAFileIsListedWithItsLines()
+        Pokreni(JobsDokumenti2Tests.Podaci())
+        JobsDokumenti2Tests.Sifre()
+        JobsDokumenti2Tests.Narudzba()
+        Dim ds As New DataSet("Fakture")
+        Dim z = ds.Tables.Add("Zaglavlja")
+        For Each k In {"zagid", "skladiste", "vrstadokumenta"}
+            z.Columns.Add(k, GetType(Integer))
+        Next
+        z.Columns.Add("datumdokumenta", GetType(Date))
+        For Each k In {"brojdokumenta", "obracunskajedinica", "kupac", "napomena"}
+            z.Columns.Add(k)
+        Next
+        z.Rows.Add(1, 1, 21, Today, "77/26", "1", "K1", "Iz fajla")
+        Dim st = ds.Tables.Add("Stavke")
+        st.Columns.Add("zagid", GetType(Integer)) : st.Columns.Add("sifra") : st.Columns.Add("tarifa")
+        For Each k In {"izlaz", "vpc", "mpc", "popustpos"}
+            st.Columns.Add(k, GetType(Decimal))
+        Next
+        st.Rows.Add(1, "A1", "E", 2D, 10D, 11.7D, 0D)
+        st.Rows.Add(1, "A2", "E", 3D, 5D, 5.85D, 10D)
+        Dim fajl = Path.Combine(Path.GetTempPath(), "JobsHotel5Fakture_" & Guid.NewGuid().ToString("N") & ".xml")
+        ds.WriteXml(fajl, XmlWriteMode.WriteSchema)
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim nar = JobsDokumenti2Tests.Kupaca(f, f.rpVP, f.btnVPNarudzbeKupaca)
+            Assert.True(SacekajDok(Function() nar.GVZag.RowCount = 1 AndAlso nar.GVSta.RowCount = 2))
+            Assert.Equal(0, ZatvoriPoruke(Sub() JobsDokumenti2Tests.KlikStavke(nar.btnServisFaktura)))
+            ZatvoriPoruke(Sub() nar.Close())
+            Dim fak = Otvori(Of FaktureForm)(f, f.rpVP, f.btnVPFakture)
+            h = fak.Handle
+            JobsDokumenti2Tests.Ucitana(fak)
+            Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1))
+            IzaberiDatoteku(fak.OFD, fajl, Sub() JobsDokumenti2Tests.KlikStavke(fak.btnImportFakture))
+            Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 2))
+            fak.GVZag.FocusedRowHandle = fak.GVZag.LocateByValue(0, fak.colRMZ_DOK, "77/26")
+            Assert.Equal("K1", CStr(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_PARTNER)))
+            ' 2 x 11.70 and 3 x 5.85 less 10 %.
+            Assert.Equal(23.4D + 15.8D, CDec(fak.GVZag.GetFocusedRowCellValue(fak.colMPV)))
+            Assert.True(SacekajDok(Function() fak.GVSta.RowCount = 2))
+            Assert.Equal({2D, 3D}, {"A1", "A2"}.Select(Function(a) CDec(fak.GVSta.GetRowCellValue(fak.GVSta.LocateByValue(0, fak.colRMS_SIFRA, a), "RMS_IZLAZ"))))
+            Sacekaj(5)
+            ZatvoriPoruke(Sub() fak.Close())
+        End Using
+        File.Delete(fajl)
     End Sub
 
 End Class
