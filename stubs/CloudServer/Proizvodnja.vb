@@ -12,7 +12,8 @@
 ' new line of the norm ZagID with its article's name, catalogue number and unit; an unknown code refuses the sheet.
 ' A service work order's print (CloudRMServisi2 Report_RadniNaloziServisa, RMRadniNalogServisiranja(TAB)): table RNServisa,
 ' one row a kept line of the order (kind 96, RadniNalogServisaForm) with its header's number, dates and note, the customer's
-' (Narucilac, RMZ_PARTNER) and the servicer's (Serviser, RMZ_PRIMALAC) names, its mark (OZNAKA, RMZ_POS_SIFRAOSIGURANJA),
+' (Narucilac, RMZ_PARTNER) and the servicer's (Serviser, RMZ_PRIMALAC) names, its mark (OZNAKA, RMZ_POS_SIFRAOSIGURANJA), its
+' maker (JUZER) empty as in an invoice's print (the users are the sign-in's, not kept here),
 ' the line's article, quantity out, serial number, warranty (GARANCIJA), warehouse it is invoiced from (SaSkladistaFaktura,
 ' the name of RMS_POS_DOKTOR), its zero-price and installed marks as kept (RMS_POS_PRINTORDER, RMS_STATUS).
 ' A vehicle's service history (CloudServisiVozila Report_HistorijaVozila, VozilaHistorijaReport): table DTServisiVozila,
@@ -113,7 +114,7 @@ Partial Public Class Store
                     Return New Dictionary(Of String, Object) From {{"", ""}}
                 Case "Report_RadniNaloziServisa"
                     Dim t As New DataTable("RNServisa")
-                    For Each k In {"RMZ_DOK", "RMZ_DOKPRATECI", "RMZ_NAPOMENA", "Narucilac", "Serviser", "OZNAKA", "RMS_SIFRA", "ART_NAZIV", "ART_JM", "RMS_SERBR", "GARANCIJA", "SaSkladistaFaktura", "RMS_DODATNIOPIS", "RMS_POS_PRINTORDER_UGaranciji", "RMS_STATUS_Ugradjeno"}
+                    For Each k In {"RMZ_DOK", "RMZ_DOKPRATECI", "RMZ_NAPOMENA", "Narucilac", "Serviser", "OZNAKA", "RMS_SIFRA", "ART_NAZIV", "ART_JM", "RMS_SERBR", "GARANCIJA", "SaSkladistaFaktura", "RMS_DODATNIOPIS", "RMS_POS_PRINTORDER_UGaranciji", "RMS_STATUS_Ugradjeno", "JUZER"}
                         t.Columns.Add(k).DefaultValue = ""
                     Next
                     t.Columns.Add("RMZ_DATDOK", GetType(Date)) : t.Columns.Add("RMZ_DATDOKPRATECI", GetType(Date)) : t.Columns.Add("RMS_IZLAZ", GetType(Decimal))

@@ -28,6 +28,9 @@ Public Class JobsHotel5Tests
         If server IsNot Nothing Then server.Stop()
         GL_ROBNO = 0
         GL_PRO = 0
+        GL_REAL = 0
+        GL_BUILD = 0
+        GL_SERVISI = 0
     End Sub
 
     ' The truck travel orders (AL page, issue 43): two saved, the print of the focused one (ALPutniVozilaTeretniReport,
@@ -286,6 +289,85 @@ Public Class JobsHotel5Tests
             ZatvoriPoruke(Sub() fak.Close())
         End Using
         File.Delete(fajl)
+    End Sub
+
+    ' A service work order's print (VP page RadniNalogServisaForm, Print -> RMRadniNalogServisiranja,
+    ' Report_RadniNaloziServisa): the order of client K1 and servicer S1 with its mark and two parts prints both names, the
+    ' mark and the parts.
+    <Fact>
+    Public Sub ServiceWorkOrderPrintShowsClientServicerAndParts()
+        Pokreni(JobsServisTests.Podaci())
+        Using f = JobsServisTests.Glavna()
+            Dim n = JobsServisTests.Pokreni(Of RadniNalogServisaForm)(f, f.rpVP, f.btnVPRNServisa)
+            Assert.True(SacekajDok(Function() n.GCZag.DataSource IsNot Nothing AndAlso n.btnNovoZaglavlje.Enabled))
+            Klik(n.btnNovoZaglavlje)
+            Assert.True(JobsDokumenti2Tests.Unesi(n.txtServiser, "S1"))
+            n.LookUpSkladistaNa.EditValue = 1S
+            Assert.True(JobsDokumenti2Tests.Unesi(n.txtNarucilac, "K1"))
+            n.txtOznaka.Text = "SA-123-BC"
+            Klik(n.btnSnimiZag)
+            Assert.True(SacekajDok(Function() n.GVZag.RowCount = 1 AndAlso CInt(n.GVZag.GetFocusedRowCellValue(n.colRMZ_ID)) > 0))
+            Klik(n.btnNovaStavka)
+            For Each s In {({"D1", 1D}), ({"D2", 4.5D})}
+                Assert.True(JobsDokumenti2Tests.Unesi(n.txtSifra, s(0)))
+                n.ceKolicina.EditValue = s(1)
+                Klik(n.btnSnimiSta)
+            Next
+            Klik(n.btnOtkaziSta)
+            Assert.True(SacekajDok(Function() n.GVSta.RowCount = 2 AndAlso Enumerable.Range(0, 2).All(Function(i) CInt(n.GVSta.GetRowCellValue(i, "RMS_ID")) > 0)))
+            Dim tekst = JobsBezMenija2Tests.TekstPregleda(Sub() Klik(n.btnPrint))
+            For Each vrijednost In {"Kupac", "Serviser Marko", "SA-123-BC", "Filter ulja", "Motorno ulje"}
+                Assert.Contains(vrijednost, tekst)
+            Next
+            n.Close()
+        End Using
+    End Sub
+
+    ' A vehicle's service history (SERVISI page SVVozila, print menu History -> VozilaHistorijaReport, Report_HistorijaVozila):
+    ' the vehicle SA-123-BC and a work order with part D2 (4.5) made through their screens; the history prints the part.
+    <Fact>
+    Public Sub VehicleHistoryPrintShowsItsWorkOrdersParts()
+        Pokreni(JobsServisTests.Podaci())
+        Using f = JobsServisTests.Glavna()
+            Dim v = JobsServisTests.Pokreni(Of SVVozila)(f, f.rpSERVISI, f.btnSV_Vozila)
+            Klik(v.btnNovi)
+            v.txtSasija.Text = "WVWZZZ1KZ"
+            v.txtBoja.Text = "Crna"
+            v.cboMarka.EditValue = 1
+            v.cboOblik.EditValue = 1
+            v.cboVrsta.EditValue = 1
+            CType(v.GCTablice.DataSource, DataTable).Rows.Add("SA-123-BC", Today)
+            CType(v.GCVlasnici.DataSource, DataTable).Rows.Add("K1", Today, "Kupac d.o.o.")
+            CType(v.GCVozaci.DataSource, DataTable).Rows.Add("Marko Maric", "", "", "", "")
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(v.btnPrintaj)))
+            v.Close()
+            Dim napusti = Sub(c As Control) GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+            Dim n = JobsServisTests.Pokreni(Of SVNaloziForm)(f, f.rpSERVISI, f.btnSV_VelNalozi)
+            JobsServisTests.UDijalogu(Of SVNaloziZag)(Sub() Klik(n.btnNoviNalog),
+                                                     Sub(d)
+                                                         d.txtVozilo.Text = "SA-123-BC"
+                                                         napusti(d.txtVozilo)
+                                                         d.txtServiser.Text = "S1"
+                                                         napusti(d.txtServiser)
+                                                         Klik(d.btnSnimi)
+                                                     End Sub)
+            Assert.True(SacekajDok(Function() n.GVZag.RowCount = 1 AndAlso n.btnNovaStavka.Enabled))
+            Assert.Equal(0, JobsServisTests.UDijalogu(Of SVNaloziSta)(Sub() Klik(n.btnNovaStavka),
+                                                                     Sub(d)
+                                                                         d.txtSifra.Text = "D2"
+                                                                         d.ceKolicina.EditValue = 4.5D
+                                                                         Klik(d.btnSnimi)
+                                                                     End Sub))
+            Assert.True(SacekajDok(Function() n.GVSta.RowCount = 1))
+            n.Close()
+            v = JobsServisTests.Pokreni(Of SVVozila)(f, f.rpSERVISI, f.btnSV_Vozila)
+            Assert.True(SacekajDok(Function() v.GView.RowCount = 1 AndAlso CInt(v.GView.GetFocusedRowCellValue(v.colAUT_ID)) > 0))
+            Dim tekst = JobsBezMenija2Tests.TekstPregleda(Sub() JobsStalnaTests.KlikStavke(v.PopUpPrint_Historija))
+            For Each vrijednost In {"D2", "Motorno", "ulje"}
+                Assert.Contains(vrijednost, tekst)
+            Next
+            v.Close()
+        End Using
     End Sub
 
 End Class
