@@ -10,6 +10,12 @@
 ' As for the work order's own print (RadniNalozi.vb), nothing kept marks the rows the report puts first by "2007":
 ' ART_PAKOVANJE is "" for all. A norm's lines from a sheet (CloudSifrarnici2 NormativStavke_ImportExcel_Novi): each row a
 ' new line of the norm ZagID with its article's name, catalogue number and unit; an unknown code refuses the sheet.
+' The produced articles (CloudRMServisi Report_ProizvedeniArtikli, RMProizvedeniArtikliReport): each product of the kept
+' work orders (kind 95) of the warehouses sent dated in the period, once per parent, with the order's number and date and
+' the warehouse's prices (NC, margin, VPC, tax, MPC; the value at MPC). An invoices' file (CloudRMServisi4
+' Fakture_ImportServis, FaktureForm's import) in the program's own format, as xxForma writes its sample (DataSet "Fakture":
+' "Zaglavlja", "Stavke" by zagid): each header a new goods header, each of its lines a line with its values out after the
+' discount; an unknown buyer or code refuses the file.
 ' A service work order's print (CloudRMServisi2 Report_RadniNaloziServisa, RMRadniNalogServisiranja(TAB)): table RNServisa,
 ' one row a kept line of the order (kind 96, RadniNalogServisaForm) with its header's number, dates and note, the customer's
 ' (Narucilac, RMZ_PARTNER) and the servicer's (Serviser, RMZ_PRIMALAC) names, its mark (OZNAKA, RMZ_POS_SIFRAOSIGURANJA), its
