@@ -40,14 +40,16 @@ Public Class JobsHotel5Tests
         Pokreni(JobsAlatiTests.Podaci())
         Using f As New MainForm
             Dim t = JobsFUPlaTests.Pokreni(Of PutniVozilaTeretniForm)(f, f.rpALATI, f.ALPutniTeretni)
-            For Each par In {({"0001/2026", "Mujo Mujic", "Sarajevo - Split", "MAN TGX", "TG-123"}), ({"0002/2026", "Suljo Suljic", "Mostar - Zagreb", "Volvo FH", "VO-456"})}
+            Dim brojevi As New List(Of String)
+            For Each par In {({"Mujo Mujic", "Sarajevo - Split", "MAN TGX", "TG-123"}), ({"Suljo Suljic", "Mostar - Zagreb", "Volvo FH", "VO-456"})}
                 Klik(t.btnNovi)
-                t.txtPV_BROJ.Text = par(0) : t.txtPV_VOZAC.Text = par(1) : t.txtPV_RELACIJA.Text = par(2) : t.txtPV_VOZILO.Text = par(3) : t.txtPV_REGISTRACIJA.Text = par(4)
+                brojevi.Add(t.txtPV_BROJ.Text)
+                t.txtPV_VOZAC.Text = par(0) : t.txtPV_RELACIJA.Text = par(1) : t.txtPV_VOZILO.Text = par(2) : t.txtPV_REGISTRACIJA.Text = par(3)
                 Assert.Equal(0, ZatvoriPoruke(Sub() Klik(t.btnIzmjeni)))
             Next
-            t.GView.FocusedRowHandle = t.GView.LocateByValue(0, t.colPV_BROJ, "0001/2026")
+            t.GView.FocusedRowHandle = t.GView.LocateByValue(0, t.colPV_BROJ, brojevi(0))
             Dim tekst = JobsBezMenija2Tests.TekstPregleda(Sub() Klik(t.btnPrintaj))
-            For Each vrijednost In {"0001/2026", "Mujo Mujic", "Sarajevo - Split", "MAN TGX", "TG-123"}
+            For Each vrijednost In {brojevi(0), "Mujo Mujic", "Sarajevo - Split", "MAN TGX", "TG-123"}
                 Assert.Contains(vrijednost, tekst)
             Next
             Assert.DoesNotContain("Suljo", tekst)
