@@ -25,7 +25,7 @@ Partial Public Class Store
     Private Shared ReadOnly KasaOperacije As String() = {"GetSQLDate", "SyncDocuments", "PrenesiBodove", "ToDo_Snimi", "POS_PregledSmjeneTouch", "POS_PrometSmjene_DOS",
         "POS_ReklamiraniPrekoBF", "UcitajPOSRacun", "RaspolozivostArtiklaZaPOS", "MaksimalniDugPartnera_Preostalo", "CallCentar_PartnerSaldo",
         "POS_Fakture_Otplatni_Uplata_Kredita_Print_GK", "CRM_Partner_Journal", "CRM_Artikal_Journal", "DajGrupuKarticaReport", "Fiskalizacija_BrojUredjaja",
-        "MoveDocument", "Artikli_Doc_PopulateDG", "Dashboard_ToDoList", "DajGrupuKartica", "BrisiGrupuKartica"}
+        "MoveDocument", "Artikli_Doc_PopulateDG", "Dashboard_ToDoList", "DajGrupuKartica", "BrisiGrupuKartica", "Import_Racuna_XML", "Fiskalizacija_PopulateGRID_Tehnicki"}
 
     ''' <summary>The answer of an operation of this part, or Nothing for any other operation.</summary>
     Private Function Kasa(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
@@ -70,6 +70,36 @@ Partial Public Class Store
                     Next
                 End SyncLock
                 Return New Dictionary(Of String, Object) From {{"", ""}}
+            Case "Import_Racuna_XML"
+                ' The code lists' own export read back (DrzaveKantoniOpcineForm, "Export/Import računa XML": the countries',
+                ' cantons' and municipalities' tables with their public revenues' banks and accounts): each table's rows go
+                ' into its kept code list by their id, a kept row taking the values sent, another added.
+                Dim kljucevi As New Dictionary(Of String, String) From {{"Drzave", "DRZAVA_ID"}, {"Kantoni", "KANTON_ID"}, {"Gradovi", "GRAD_ID"}}
+                For Each t As DataTable In CType(v("DS"), DataSet).Tables
+                    Dim porodica = If(t.TableName.StartsWith("tbl"), t.TableName.Substring(3), t.TableName)
+                    If Not kljucevi.ContainsKey(porodica) OrElse Not t.Columns.Contains(kljucevi(porodica)) Then Continue For
+                    UvozSifrarnika(firma, porodica, kljucevi(porodica), t, True)
+                    UvozSifrarnika(firma, porodica, kljucevi(porodica), t, False)
+                Next
+                Return New Dictionary(Of String, Object) From {{"", ""}}
+            Case "Fiskalizacija_PopulateGRID_Tehnicki"
+                ' A fiscal device's technical tickets: the CRM's kept tasks (CRMTask, Podforme8.vb) of its IBFU as serial number
+                ' (CRM_SERBR, as the register's "new ticket" fills it) and of its partner, by date: the task's code (CRM_SIFRA),
+                ' its kind's name, the IBFU, the date and the note.
+                Dim t As New DataTable("Tehnicki")
+                For Each k In {"SIFRA", "VRSTA", "IBFU", "DATUM", "NAPOMENA"}
+                    t.Columns.Add(k, If(k = "DATUM", GetType(Date), GetType(String)))
+                Next
+                SyncLock _lock
+                    Dim zadaci = Kept(firma, "CRMTask", False)
+                    If zadaci IsNot Nothing AndAlso zadaci.Tables.Contains("Taskovi") Then
+                        For Each r In zadaci.Tables("Taskovi").Rows.Cast(Of DataRow)().Where(Function(x) Tekst(x, "CRM_SERBR") = Convert.ToString(v("IBFU")) AndAlso Tekst(x, "CRM_PARTNER") = Convert.ToString(v("Partner"))).
+                                      OrderBy(Function(x) If(IsDBNull(x("CRM_DATUM")), Date.MinValue, CDate(x("CRM_DATUM"))))
+                            t.Rows.Add(Tekst(r, "CRM_SIFRA"), Tekst(Red(firma, "CRMVrste", "VR_ID", r("CRM_VR_ID")), "VR_NAZIV"), Tekst(r, "CRM_SERBR"), r("CRM_DATUM"), Tekst(r, "CRM_NAPOMENA"))
+                        Next
+                    End If
+                End SyncLock
+                Return New Dictionary(Of String, Object) From {{"", jedna(t)}}
             Case "ToDo_Snimi"
                 If CInt(v("iNacin")) <> 3 Then Return Nothing
                 ' A to-do's delete (iNacin 3) sends the rows to remove; other saves keep them (Store.vb).
@@ -95,13 +125,7 @@ Partial Public Class Store
                                          ({"21", "22", "23"}.Contains(Tekst(z, "RMZ_VD")) OrElse (narudzbe AndAlso {"31", "32", "33"}.Contains(Tekst(z, "RMZ_VD")) AndAlso KasaIznos(z, "RMZ_OTAC_ID") = 0))).ToList()
             Dim artikal = Function(sifra As Object) Red(firma, "Artikli", "ART_SIFRA", sifra)
             Dim grupa = Function(sifra As Object) Red(firma, "GrupeArtikala", "AGP_ID", Tekst(artikal(sifra), "ART_GRUPA"))
-            ' A partner's balance: debit less credit of its kept ledger lines on the partners' accounts (types 152-154, Knjiga.vb)
-            ' dated in the period.
-            Dim tipovi As New Dictionary(Of String, String)
-            Dim saldo = Function(partner As Object, od As Date, doDana As Date) Knjizenja(firma, tipovi).Where(
-                            Function(r) Tekst(r, "GKM_PARTNER") = Convert.ToString(partner) AndAlso {"152", "153", "154"}.Contains(If(tipovi.ContainsKey(Tekst(r, "GKM_KONTO")), tipovi(Tekst(r, "GKM_KONTO")), "")) AndAlso
-                                        (IsDBNull(r("GKM_DATDOK")) OrElse (CDate(r("GKM_DATDOK")).Date >= od AndAlso CDate(r("GKM_DATDOK")).Date <= doDana))).
-                            Sum(Function(r) KasaIznos(r, "GKM_DUGUJE") - KasaIznos(r, "GKM_POTRAZUJE"))
+            Dim saldo = Function(partner As Object, od As Date, doDana As Date) SaldoPartnera(firma, partner, od, doDana)
             Select Case op.Name
                 Case "POS_PregledSmjeneTouch"
                     ' The shift's lines (Smjena) with their receipt's till, number, table, user, shift and day (the program
@@ -285,6 +309,18 @@ Partial Public Class Store
             End Select
         End SyncLock
         Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' A partner's balance: debit less credit of its kept ledger lines on the partners' accounts (types 152-154, Knjiga.vb)
+    ''' dated in the period (a line without a document date always).
+    ''' </summary>
+    Private Function SaldoPartnera(firma As String, partner As Object, od As Date, doDana As Date) As Decimal
+        Dim tipovi As New Dictionary(Of String, String)
+        Return Knjizenja(firma, tipovi).Where(
+            Function(r) Tekst(r, "GKM_PARTNER") = Convert.ToString(partner) AndAlso {"152", "153", "154"}.Contains(If(tipovi.ContainsKey(Tekst(r, "GKM_KONTO")), tipovi(Tekst(r, "GKM_KONTO")), "")) AndAlso
+                        (IsDBNull(r("GKM_DATDOK")) OrElse (CDate(r("GKM_DATDOK")).Date >= od AndAlso CDate(r("GKM_DATDOK")).Date <= doDana))).
+            Sum(Function(r) KasaIznos(r, "GKM_DUGUJE") - KasaIznos(r, "GKM_POTRAZUJE"))
     End Function
 
     ''' <summary>A number of a row's column, 0 when the row, the column or its value is missing.</summary>

@@ -114,6 +114,29 @@ Partial Public Class Store
                 Dim sifrarnik = {({"Partneri", "P_SIFRA"}), ({"ObrJed", "OJ_ID"}), ({"Sheme", Nothing})}(Array.IndexOf({"Partneri", "ObrJed", "ShemeKnjizenja"}, op.Name.Substring(0, op.Name.IndexOf("_"c))))
                 UvozSifrarnika(firma, sifrarnik(0), sifrarnik(1), CType(ulaz("DS"), DataSet).Tables(0), CInt(ulaz("Nacin")) <> 0)
                 Return gotovo
+            Case "Limiti_PopulateGrid"
+                ' The partners' debt limits (PartneriLimiti): each kept partner with a limit (P_MAKSIMALNIDUG, of the kind
+                ' P_MAXDUGTIP, holding from P_OTISAO, where the partner screen keeps the limit's day), its code, name and types;
+                ' used its balance from that day (as the till's MaksimalniDugPartnera_Preostalo, Kasa.vb: no rule names a kind's
+                ' own), the rest the limit less it. The kind's name is named nowhere: empty.
+                Dim t As New DataTable("Limiti")
+                For Each k In {"PARTNER", "PARTNERNAZIV", "PARTNERTIP", "PARTNERTIPPARTNERA", "MAXDUGTIPNAZIV", "MAXDUG", "ISKORISTENO", "OSTALO", "MAXDUGDATUM", "MAXDUGTIP"}
+                    t.Columns.Add(k, If({"MAXDUG", "ISKORISTENO", "OSTALO"}.Contains(k), GetType(Decimal), If(k = "MAXDUGDATUM", GetType(Date), GetType(String))))
+                Next
+                Dim partneri As List(Of DataRow)
+                SyncLock _lock
+                    partneri = Redovi(Kept(firma, "Partneri", False)).Where(Function(p) KasaIznos(p, "P_MAKSIMALNIDUG") <> 0).OrderBy(Function(p) Tekst(p, "P_SIFRA")).ToList()
+                End SyncLock
+                For Each p In partneri
+                    Dim dan = If(p.Table.Columns.Contains("P_OTISAO"), VrijednostKolone(p("P_OTISAO"), GetType(Date), Nothing), Nothing)
+                    Dim od = If(dan Is Nothing, Date.MinValue, CDate(dan).Date)
+                    Dim iskoristeno = SaldoPartnera(firma, p("P_SIFRA"), od, Date.MaxValue.Date)
+                    t.Rows.Add(Tekst(p, "P_SIFRA"), Tekst(p, "P_NAZIV"), Tekst(p, "P_TIP"), Tekst(p, "P_TIPPARTNERA"), "", KasaIznos(p, "P_MAKSIMALNIDUG"), iskoristeno,
+                               KasaIznos(p, "P_MAKSIMALNIDUG") - iskoristeno, If(od = Date.MinValue, CObj(DBNull.Value), od), Tekst(p, "P_MAXDUGTIP"))
+                Next
+                Dim ds As New DataSet("Limiti")
+                ds.Tables.Add(t)
+                Return New Dictionary(Of String, Object) From {{"", ds}}
             Case "ObrJed_DodijeliPartnere"
                 Dim sifre = CType(ulaz("DSPart"), DataSet).Tables(0).Rows.Cast(Of DataRow)().Select(Function(r) Convert.ToString(r("P_SIFRA"))).ToList()
                 SyncLock _lock

@@ -7,7 +7,9 @@ Imports Microsoft.Win32
 ' The answers the stand-in cloud server works out for the tills, CRM and the loyalty club (stubs/CloudServer/Kasa.vb), as
 ' the program's screens reach them: a till's receipt reclaimed by its fiscal number (the till's seed and NSC printer as
 ' JobsPOS2Tests'), the call centre's balance of a partner with a posted invoice (JobsKnjizenjeTests' seed and invoice),
-' and points moved from one loyalty card to another (two members, whose save names no columns: the server's seed).
+' points moved from one loyalty card to another (two members, whose save names no columns: the server's seed), the
+' code lists' accounts carried by file to a company that keeps none and a fiscal device's technical tickets (the CRM's
+' kind "Tehnički pregled", id 1030 as the program names it: the server's seed).
 Public Class JobsKasaOdgovoriTests
     Implements IDisposable
 
@@ -24,6 +26,13 @@ Public Class JobsKasaOdgovoriTests
         t.Rows.Add(1, "100001", 1, "Ana", "Anic", "Titova 1", 0, "")
         t.Rows.Add(2, "100002", 1, "Marko", "Maric", "Titova 2", 0, "")
         ds.WriteXml(Path.Combine(folder, "Kontakte.xml"), XmlWriteMode.IgnoreSchema)
+        Dim vrste As New DataSet("CRMVrste")
+        vrste.Tables.Add("tblCRMVrste")
+        For Each k In {"VR_ID", "VR_TIPID", "VR_NAZIV"}
+            vrste.Tables(0).Columns.Add(k)
+        Next
+        vrste.Tables(0).Rows.Add(1030, CInt(CRMSingle.enTip.Proizvodi), "Tehnički pregled")
+        vrste.WriteXml(Path.Combine(folder, "CRMVrste.xml"), XmlWriteMode.IgnoreSchema)
         server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, folder, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
         server.Start()
     End Sub
@@ -51,6 +60,34 @@ Public Class JobsKasaOdgovoriTests
             t.Stop()
         End Using
     End Sub
+
+    ''' <summary>
+    ''' Runs the call; the file dialog it opens (one of its own) gets the file's path and its Open or Save button as a
+    ''' person picks the file, each other modal window is closed; gives how many were closed.
+    ''' </summary>
+    Private Shared Function UDatoteku(ByVal putanja As String, ByVal poziv As Action) As Integer
+        Dim zatvoreno = 0
+        Dim sve As Func(Of Control, IEnumerable(Of Control)) = Nothing
+        sve = Function(c) c.Controls.Cast(Of Control)().SelectMany(Function(d) {d}.Concat(sve(d)))
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim m = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal)
+                                   If m Is Nothing Then Return
+                                   Dim ime = sve(m).OfType(Of ComboBox)().FirstOrDefault(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle <> ComboBoxStyle.DropDownList)
+                                   Dim dugme = sve(m).OfType(Of Button)().FirstOrDefault(Function(b) {"Open", "Save"}.Contains(b.Text.Replace("&", "")))
+                                   If ime Is Nothing OrElse dugme Is Nothing Then
+                                       m.Close() : zatvoreno += 1
+                                   Else
+                                       ime.Text = putanja
+                                       dugme.PerformClick()
+                                   End If
+                               End Sub
+            t.Start()
+            poziv()
+            t.Stop()
+        End Using
+        Return zatvoreno
+    End Function
 
     ''' <summary>The rows of a grid's table as "a|b|..." of the columns named, sorted.</summary>
     Private Shared Function Redovi(ByVal izvor As Object, ParamArray kolone As String()) As String()
@@ -172,6 +209,79 @@ Public Class JobsKasaOdgovoriTests
                 Assert.Equal(kartica.Skip(1).ToArray(), Redovi(k.GControl.DataSource, "MAL_KARTICA", "MAL_POTROSACID", "MAL_BROJBODOVA", "MAL_NAPOMENA"))
             Next
             k.Close()
+        End Using
+    End Sub
+
+    ' SIF "Općine" (DrzaveKantoniOpcineForm): a country, its canton and a city with its tax account saved, the code lists
+    ' exported to a file (option "Export računa XML"); on a company that keeps none (the server started anew) the file
+    ' imported (option "Import računa XML", its message closed): the code lists read again hold the three, the city with its
+    ' account under the canton.
+    <Fact>
+    Public Sub CodeListsAccountsCarriedByFileToACompanyThatKeepsNone()
+        Dim datoteka = Path.Combine(Path.GetTempPath(), "JobsKasaRacuni_" & Guid.NewGuid().ToString("N") & ".xml")
+        JobsKnjizenjeTests.Sifre()
+        Try
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim cache As Func(Of DataTable)() = {Function() classDrzaveKantoniOpcine.cacheDrzave, Function() classDrzaveKantoniOpcine.cacheKantoni, Function() classDrzaveKantoniOpcine.cacheGradovi}
+                Dim d As DrzaveKantoniOpcineForm = Nothing
+                For i = 0 To 2
+                    d = JobsKnjizenjeTests.Pokreni(Of DrzaveKantoniOpcineForm)(f, f.rpSIF, f.SIFOpcine)
+                    Klik({CType(d.btnNovaDrzava, Control), d.btnNoviKanton, d.btnNoviGrad}(i))
+                    d.txtG_GRADIME.Text = {"FBiH", "Centar", "Sarajevo"}(i) : d.txtG_POR_RACUN.Text = {"", "", "1411965320008475"}(i)
+                    Klik(d.btnPrintaj)
+                    Dim c = cache(i)
+                    Assert.True(SacekajDok(Function() c().Rows.Count = 1 AndAlso CInt(c().Rows(0)(0)) > 0))
+                    If i < 2 Then Klik(d.btnIzlaz)
+                Next
+                Assert.Equal(0, UDatoteku(datoteka, Sub() d.cboOpcije.EditValue = 5S))
+                Assert.True(File.Exists(datoteka))
+
+                server.Stop()
+                server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, JobsKnjizenjeTests.Podaci(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+                server.Start()
+                classDrzaveKantoniOpcine.QueueGradovi(1)
+                Assert.Equal(0, classDrzaveKantoniOpcine.cacheGradovi.Rows.Count)
+                Assert.Equal(1, UDatoteku(datoteka, Sub() d.cboOpcije.EditValue = 6S))
+                Dim kanton = classDrzaveKantoniOpcine.cacheKantoni.Rows.Cast(Of DataRow)().Single()
+                Assert.Equal({"FBiH", "Centar"}, {CStr(classDrzaveKantoniOpcine.cacheDrzave.Rows.Cast(Of DataRow)().Single()("DR_IME")), CStr(kanton("K_KANTON"))})
+                Assert.Equal({"Sarajevo|1411965320008475|" & CStr(kanton("KANTON_ID"))}, Redovi(classDrzaveKantoniOpcine.cacheGradovi, "G_GRADIME", "G_POR_RACUN", "KANTON_ID"))
+                Klik(d.btnIzlaz)
+            End Using
+        Finally
+            If File.Exists(datoteka) Then File.Delete(datoteka)
+        End Try
+    End Sub
+
+    ' ALATI "Fiskalizacija" (FiskalizacijaForm): a device of K1 saved, a technical ticket made from its context menu ("new
+    ' CRM": CRMSingle, type products, its kind the program's "Tehnički pregled") with a note; the device opened again
+    ' (Izmjeni) lists the ticket under it with its kind, IBFU, date and note.
+    <Fact>
+    Public Sub FiscalDeviceListsItsTechnicalTickets()
+        JobsKnjizenjeTests.Sifre()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim x = Otvori(Of FiskalizacijaForm)(f, f.rpALATI, f.ALLFisalizacija)
+            Klik(x.btnNovi)
+            x.txtPartner.Text = "K1"
+            JobsBezMenija2Tests.NapustiPolje(x.txtPartner)
+            x.txtUgovor.Text = "U-1"
+            x.deDatumFiskalizacije.EditValue = Today
+            x.cboStatus.EditValue = "FISKALIZOVAN"
+            x.txtIBFU.Text = "AB123456"
+            Klik(x.btnPrintaj)
+            x.GView.FocusedRowHandle = x.GView.LocateByValue(0, x.colIBFU, "AB123456")
+            x.cm_NoviTehnicki.PerformClick()
+            Dim z = Application.OpenForms.OfType(Of CRMSingle)().Single()
+            z.txtNapomena.Text = "Redovni servis"
+            ZatvoriPoruke(Sub() Klik(z.btnSnimi))
+            Assert.True(z.IsDisposed)
+            x.GView.FocusedRowHandle = x.GView.LocateByValue(0, x.colIBFU, "AB123456")
+            Klik(x.btnIzmjeni)
+            Dim t = CType(x.GC2.DataSource, DataTable)
+            Assert.Equal({"Tehnički pregled|AB123456|Redovni servis"}, Redovi(t, "VRSTA", "IBFU", "NAPOMENA"))
+            Assert.Equal(Today, CDate(t.Rows(0)("DATUM")).Date)
+            ZatvoriPoruke(Sub() x.Close())
         End Using
     End Sub
 

@@ -1,14 +1,16 @@
+Imports System.IO
 Imports System.Reflection
 Imports System.Windows.Forms
 Imports LineWin
 
 ' The payment orders' print and the orders made from a payroll (AL page, VirmaniForm), the ledger's order imported from a
-' file and posted (GKDnevniForm), and a partner sheet's import with a code change (PartneriForm), against the stand-in cloud
-' server (stubs/CloudServer, Virmani.vb), which works the answers out from what the program saved.
+' file and posted (GKDnevniForm), a partner sheet's import with a code change and the partners' debt limits (PartneriForm),
+' and a VAT book line's document mailed to its partner (GKKUFKIFForm), against the stand-in cloud server
+' (stubs/CloudServer, Virmani.vb, Posta.vb), which works the answers out from what the program saved.
 Public Class JobsVirmaniTests
     Implements IDisposable
 
-    Private ReadOnly server As CloudServer.Server
+    Private server As CloudServer.Server
     Private ReadOnly glavne As New List(Of MainForm)
 
     Public Sub New()
@@ -75,15 +77,90 @@ Public Class JobsVirmaniTests
 
     ''' <summary>A kept partner's bank account, saved again through the partner list's own service-client save.</summary>
     Private Shared Sub DajRacun(ByVal sifra As String, ByVal racun As String)
+        DajPartneru(sifra, "P_BANKARACUN", racun)
+    End Sub
+
+    ''' <summary>A kept partner's values (column, value, ...), saved again through the partner list's own service-client save; the first one awaited.</summary>
+    Private Shared Sub DajPartneru(ByVal sifra As String, ParamArray polja As Object())
         classPartneri.QueuePartneri(1)
         Dim p = classPartneri.cachePartneri.Rows.Find(sifra)
-        p("P_BANKARACUN") = racun
+        For i = 0 To polja.Length - 1 Step 2
+            p(CStr(polja(i))) = polja(i + 1)
+        Next
         Dim cp As New classPartneri()
         cp.SnimiAsync(False, p)
         Assert.True(SacekajDok(Function()
                                    classPartneri.QueuePartneri(1)
-                                   Return Convert.ToString(classPartneri.cachePartneri.Rows.Find(sifra)("P_BANKARACUN")) = racun
+                                   Return Convert.ToString(classPartneri.cachePartneri.Rows.Find(sifra)(CStr(polja(0)))) = Convert.ToString(polja(1))
                                End Function))
+    End Sub
+
+    ''' <summary>The server started anew on JobsKnjizenjeTests' seed (K1, the accounts, the services) with its code lists read.</summary>
+    Private Sub SaKnjizenjem()
+        server.Stop()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, JobsKnjizenjeTests.Podaci(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+        JobsKnjizenjeTests.Sifre()
+    End Sub
+
+    ' Issue 44: the partners' debt limits (SIF partners' option "Limit", PartneriLimiti): K1 given a limit of 500.00 holding
+    ' from the first of the year, its service invoice posted (gross 222.30 on its buyer's account): the list shows K1 with
+    ' the limit, 222.30 used and 277.70 left.
+    <Fact>
+    Public Sub PartnersLimitsShowTheUsedBalanceAndTheRest()
+        SaKnjizenjem()
+        Using f As New MainForm
+            Dim h = f.Handle
+            JobsKnjizenjeTests.ProknjizenaFaktura(f)
+            DajPartneru("K1", "P_MAKSIMALNIDUG", 500D, "P_OTISAO", New Date(Today.Year, 1, 1))
+            Dim p = JobsKnjizenjeTests.Pokreni(Of PartneriForm)(f, f.rpSIF, f.SIFPartneri)
+            p.cboOpcije.EditValue = 12S
+            Dim l = Application.OpenForms.OfType(Of PartneriLimiti)().Single()
+            Dim t = CType(l.GControl.DataSource, DataTable)
+            Assert.Equal({"K1|Kupac d.o.o.|500.00|222.30|277.70|" & New Date(Today.Year, 1, 1).ToString()},
+                         t.Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r("PARTNER"), r("PARTNERNAZIV"), CDec(r("MAXDUG")).ToString("0.00", Globalization.CultureInfo.InvariantCulture),
+                                                                                CDec(r("ISKORISTENO")).ToString("0.00", Globalization.CultureInfo.InvariantCulture), CDec(r("OSTALO")).ToString("0.00", Globalization.CultureInfo.InvariantCulture), r("MAXDUGDATUM"))))
+            l.Close()
+            p.Close()
+        End Using
+    End Sub
+
+    ' The VAT books' line document mailed to its partner (GK KIF, GKKUFKIFForm): K1's posted service invoice F-1 listed, a
+    ' PDF attached to its line (context menu "new document"), then "e-mail" (cm_email): with the company's sender (its SMTP
+    ' settings) and K1's e-mail, one mail goes to K1, subject "KIF F-1.pdf", the document attached as F-1.pdf.
+    <Fact>
+    Public Sub VatBookLineDocumentIsMailedToItsPartner()
+        SaKnjizenjem()
+        Dim mapa = Path.Combine(Path.GetTempPath(), "JobsVirmaniMail_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(mapa)
+        File.WriteAllText(Path.Combine(mapa, "faktura.pdf"), "%PDF-1.4 F-1")
+        If Directory.Exists(CloudServer.Store.PostaFolder) Then Directory.Delete(CloudServer.Store.PostaFolder, True)
+        Dim smtp As New classFirmaSettings With {.Naziv = "SMTPFrom", .Value1 = "racuni@firma.example", .Value2 = "", .uBazi = 0}
+        If FirmaSettings.Contains(smtp.Naziv) Then FirmaSettings.Remove(smtp.Naziv)
+        FirmaSettings.Add(smtp, smtp.Naziv)
+        Try
+            SnimiPromjeneFirmaSettings(0, smtp.Naziv)
+            DajPartneru("K1", "P_EMAIL", "k1@kupac.example")
+            Using f As New MainForm
+                Dim h = f.Handle
+                JobsKnjizenjeTests.ProknjizenaFaktura(f)
+                Dim k = JobsKnjizenjeTests.Pokreni(Of GKKUFKIFForm)(f, f.rpGK, f.gkKIF)
+                Assert.Equal(1, k.GView.RowCount)
+                k.GView.FocusedRowHandle = 0
+                Assert.Empty(JobsAlatiTests.IzaberiDatoteku(Path.Combine(mapa, "faktura.pdf"), Sub() k.cm_new.PerformClick()))
+                Assert.EndsWith(".pdf", CStr(k.GView.GetRowCellValue(0, "GKM_DDC")))
+                Assert.Equal(0, ZatvoriPoruke(Sub() k.cm_email.PerformClick()))
+                Dim posta = New DirectoryInfo(CloudServer.Store.PostaFolder).GetFiles("*.eml").Select(Function(x) File.ReadAllText(x.FullName)).ToList()
+                Assert.Single(posta)
+                For Each s In {"To: k1@kupac.example", "Subject: KIF F-1.pdf", "F-1.pdf", Convert.ToBase64String(Text.Encoding.ASCII.GetBytes("%PDF-1.4 F-1"))}
+                    Assert.Contains(s, posta(0))
+                Next
+                k.Close()
+            End Using
+        Finally
+            FirmaSettings.Remove(smtp.Naziv)
+            Directory.Delete(mapa, True)
+        End Try
     End Sub
 
     ' Issue 44: the orders made from a payroll (AL page, the orders' option "from the payroll"): the March payroll of two
