@@ -137,6 +137,10 @@ Partial Public Class Store
                 Dim ds As New DataSet("Limiti")
                 ds.Tables.Add(t)
                 Return New Dictionary(Of String, Object) From {{"", ds}}
+            Case "NOKIA_Payroll"
+                SyncLock _lock
+                    Return New Dictionary(Of String, Object) From {{"", NokiaPlate(firma, CInt(ulaz("Godina")), CInt(ulaz("Mjesec")))}, {"sMessage", ""}}
+                End SyncLock
             Case "ObrJed_DodijeliPartnere"
                 Dim sifre = CType(ulaz("DSPart"), DataSet).Tables(0).Rows.Cast(Of DataRow)().Select(Function(r) Convert.ToString(r("P_SIFRA"))).ToList()
                 SyncLock _lock
@@ -168,6 +172,58 @@ Partial Public Class Store
             ispis.Tables.Add(v)
         End SyncLock
         Return ispis
+    End Function
+
+    ''' <summary>
+    ''' The month's payroll as GKNokiaPayrollForm fills the SOX template with it: the kept lines (PlaceSta, Place.vb) of the
+    ''' payroll headers of that year and month (PLZ_MJESEC, 800 + the month as PlateExportNokia reads it), each with its
+    ''' worker's card. HeadCount: ICOUNT the workers; Totals: BRUTO, NETO and PIO (the employee's pension contribution) of
+    ''' the lines; BaseSalary: a line's worker (P_TIPPARTNERA, P_NAZIV, P_OBRJED, P_KOEFPLATE) with its PLS_BRUTO, PLS_NETO;
+    ''' Starters and Leavers: the month's workers who came (P_DOSAO) or left (P_OTISAO) in it; GrossMonthly: per base
+    ''' (PLOS_VEZA, PLOS_NAZIV of the bases' code list) the month's IZNOS (PRET, named nowhere, 0); AllWT: each line's bases
+    ''' as PlateExportNokia lists them, the worker, P_OBRJED, PLOS_VEZA, the base's name and IZNOS.
+    ''' </summary>
+    Private Function NokiaPlate(firma As String, godina As Integer, mjesec As Integer) As DataSet
+        Dim ds As New DataSet("DS")
+        Dim tabela = Function(ime As String, kolone As String()) As DataTable
+                         Dim t = ds.Tables.Add(ime)
+                         For Each k In kolone
+                             t.Columns.Add(k, If(k.StartsWith("PLS_") OrElse {"BRUTO", "NETO", "PIO", "P_KOEFPLATE", "IZNOS", "PRET"}.Contains(k), GetType(Decimal),
+                                              If(k = "ICOUNT", GetType(Integer), If(k = "P_DOSAO" OrElse k = "P_OTISAO", GetType(Date), GetType(String)))))
+                         Next
+                         Return t
+                     End Function
+        Dim radnik = {"P_TIPPARTNERA", "P_NAZIV"}
+        Dim broj = tabela("HeadCount", {"ICOUNT"}), ukupno = tabela("Totals", {"BRUTO", "NETO", "PIO"})
+        Dim osnovna = tabela("BaseSalary", radnik.Concat({"P_OBRJED", "P_KOEFPLATE", "PLS_BRUTO", "PLS_NETO"}).ToArray())
+        Dim dosli = tabela("Starters", radnik.Concat({"P_DOSAO", "P_KOEFPLATE"}).ToArray()), otisli = tabela("Leavers", radnik.Concat({"P_OTISAO"}).ToArray())
+        Dim mjesecno = tabela("GrossMonthly", {"PLOS_VEZA", "PLOS_NAZIV", "IZNOS", "PRET"}), sve = tabela("AllWT", radnik.Concat({"P_OBRJED", "PLOS_VEZA", "PLOS_NAZIV", "IZNOS"}).ToArray())
+        Dim zaglavlja = SSRedovi(firma, "ObracunPlata").Where(Function(z) KasaIznos(z, "PLZ_GODINA") = godina AndAlso KasaIznos(z, "PLZ_MJESEC") Mod 100 = mjesec).Select(Function(z) Tekst(z, "PLZ_ID")).ToList()
+        Dim place = PlaceTabele(firma)
+        Dim linije = place.Tables("PlateStavke").Rows.Cast(Of DataRow)().Where(Function(s) zaglavlja.Contains(Tekst(s, "PLZ_ID"))).OrderBy(Function(s) Tekst(s, "PLS_RADNIK")).ToList()
+        Dim dan = Function(p As DataRow, k As String) VrijednostKolone(If(p IsNot Nothing AndAlso p.Table.Columns.Contains(k), p(k), Nothing), GetType(Date), Nothing)
+        Dim uMjesecu = Function(d As Object) d IsNot Nothing AndAlso CDate(d).Year = godina AndAlso CDate(d).Month = mjesec
+        Dim osnovice As New List(Of Tuple(Of String, String, Decimal))
+        For Each g In linije.GroupBy(Function(s) Tekst(s, "PLS_RADNIK"))
+            Dim p = PlataRadnik(firma, g.Key)
+            If uMjesecu(dan(p, "P_DOSAO")) Then dosli.Rows.Add(Tekst(p, "P_TIPPARTNERA"), Tekst(p, "P_NAZIV"), dan(p, "P_DOSAO"), KasaIznos(p, "P_KOEFPLATE"))
+            If uMjesecu(dan(p, "P_OTISAO")) Then otisli.Rows.Add(Tekst(p, "P_TIPPARTNERA"), Tekst(p, "P_NAZIV"), dan(p, "P_OTISAO"))
+            For Each s In g
+                osnovna.Rows.Add(Tekst(p, "P_TIPPARTNERA"), Tekst(p, "P_NAZIV"), Tekst(p, "P_OBRJED"), KasaIznos(p, "P_KOEFPLATE"), KasaIznos(s, "PLS_BRUTO"), KasaIznos(s, "PLS_NETO"))
+                For Each o In PlataDjeca(place.Tables("Osnovice"), s("PLS_ID"))
+                    Dim sifra = Red(firma, "OsnoviceSifrarnik", "PLOS_ID", o("PLOS_ID"))
+                    Dim naziv = If(Tekst(o, "PLSO_NAZIV") <> "", Tekst(o, "PLSO_NAZIV"), Tekst(sifra, "PLOS_NAZIV"))
+                    sve.Rows.Add(Tekst(p, "P_TIPPARTNERA"), Tekst(p, "P_NAZIV"), Tekst(p, "P_OBRJED"), Tekst(sifra, "PLOS_VEZA"), naziv, KasaIznos(o, "PLSO_IZNOS"))
+                    osnovice.Add(Tuple.Create(Tekst(sifra, "PLOS_VEZA"), naziv, KasaIznos(o, "PLSO_IZNOS")))
+                Next
+            Next
+        Next
+        broj.Rows.Add(linije.Select(Function(s) Tekst(s, "PLS_RADNIK")).Distinct().Count())
+        ukupno.Rows.Add(linije.Sum(Function(s) KasaIznos(s, "PLS_BRUTO")), linije.Sum(Function(s) KasaIznos(s, "PLS_NETO")), linije.Sum(Function(s) KasaIznos(s, "PLS_PIOR_IZNOS")))
+        For Each g In osnovice.GroupBy(Function(o) o.Item1 & "|" & o.Item2)
+            mjesecno.Rows.Add(g.First().Item1, g.First().Item2, g.Sum(Function(o) o.Item3), 0D)
+        Next
+        Return ds
     End Function
 
     ''' <summary>Removes the kept payment orders of a type (the previous ones a creation replaces).</summary>

@@ -199,6 +199,49 @@ Public Class JobsVirmaniTests
         End Using
     End Sub
 
+    ' Issue 44: the payroll's SOX export (GK "Export" -> "Export Nokia Payroll", GKNokiaPayrollForm): the March payroll of
+    ' two workers (made as above) fills the template's two sheets ("Template" and "All WT", as the template loaded has
+    ' them): the head count and totals, each worker's base salary with his name split, the base's monthly gross and each
+    ' worker's base, with the values the payroll screen lists.
+    <Fact>
+    Public Sub NokiaPayrollExportFillsTheTemplateFromTheMonthsPayroll()
+        Using f As New MainForm
+            GetType(JobsPlate2Tests).GetMethod("RadniciIOsnovica", BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, {f})
+            Dim o = JobsFUPlaTests.Pokreni(Of ObracunPlataForm)(f, f.rpPLACE, f.btnPlateObracun)
+            Klik(o.btnNovoZaglavlje)
+            o.txtPLZ_GODINA.Text = "2026"
+            o.lookupPLZ_MJESEC.EditValue = 803S
+            o.cePLZ_OSNOV.EditValue = 500D
+            o.cboVrstaIsplate.SelectedIndex = 0
+            Klik(o.btnSnimiZaglavlje)
+            o.LookUpOsnovice.EditValue = CType(o.LookUpOsnovice.Properties.DataSource, DataTable).Rows(0)("VM")
+            o.ceIznosOsnovice.EditValue = 184D
+            Klik(o.btnSnimiOsnovice)
+            Assert.True(SacekajDok(Function() o.GCSta.DataSource IsNot Nothing AndAlso CType(o.GCSta.DataSource, DataTable).Rows.Count = 2 AndAlso
+                                              CType(o.GCSta.DataSource, DataTable).Rows.Cast(Of DataRow)().All(Function(r) CDec(r("PLS_BRUTO")) > 0)))
+            Dim linije = CType(o.GCSta.DataSource, DataTable).Rows.Cast(Of DataRow)().OrderBy(Function(r) CStr(r("PLS_RADNIK"))).ToList()
+            o.Close()
+            Dim n = JobsFUPlaTests.Pokreni(Of GKNokiaPayrollForm)(f, f.rpGK, f.btnExportNokiaPayroll)
+            Dim knjiga = n.ExcelKontrola.Document
+            knjiga.Worksheets(0).Name = "Template"
+            knjiga.Worksheets.Add("All WT")
+            n.txtYear.Text = "2026" : n.txtMonth.Text = "3"
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(n.btnFillInData)))
+            Dim celija = Function(list As String, adresa As String) As String
+                             Return knjiga.Worksheets(list).Cells(adresa).Value.ToString()
+                         End Function
+            Dim iznos = Function(r As DataRow, k As String) FormatNumber(CDec(r(k)), 2)
+            Assert.Equal({"2", FormatNumber(linije.Sum(Function(r) CDec(r("PLS_BRUTO"))), 2), FormatNumber(linije.Sum(Function(r) CDec(r("PLS_NETO"))), 2)},
+                         {"B10", "B12", "B13"}.Select(Function(a) celija("Template", a)))
+            Assert.Equal({"Marko|Markovic|" & iznos(linije(0), "PLS_BRUTO") & "|" & iznos(linije(0), "PLS_NETO"), "Ana|Anic|" & iznos(linije(1), "PLS_BRUTO") & "|" & iznos(linije(1), "PLS_NETO")},
+                         {5, 6}.Select(Function(i) String.Join("|", {"F", "G", "J", "K"}.Select(Function(c) celija("Template", c & i)))))
+            Assert.Equal("Redovan rad|" & FormatNumber(linije.Sum(Function(r) CDec(r("PLS_BRUTO"))), 2), celija("Template", "AC5") & "|" & celija("Template", "AD5"))
+            Assert.Equal({"Marko|Markovic|Redovan rad|" & iznos(linije(0), "PLS_BRUTO"), "Ana|Anic|Redovan rad|" & iznos(linije(1), "PLS_BRUTO")},
+                         {3, 4}.Select(Function(i) String.Join("|", {"E", "F", "I", "J"}.Select(Function(c) celija("All WT", c & i)))))
+            n.Close()
+        End Using
+    End Sub
+
     ''' <summary>
     ''' Runs the call; the file dialog it opens gets the file's path and its Open button as a person picks the file, each other
     ''' modal window (a message, a question) is closed; gives how many were closed (as JobsAlatiTests.IzaberiDatoteku).
