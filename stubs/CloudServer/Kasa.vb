@@ -16,9 +16,12 @@
 ' - The document manager: a document moved or copied to another folder or name (CloudDocumentManager MoveDocument), an
 '   article's documents (CloudSifrarnici2 Artikli_Doc_PopulateDG), the sync of the index with the files (SyncDocuments:
 '   here one kept list, nothing to sync).
-' - The fiscal devices' count per partner and status (CloudAlati Fiskalizacija_BrojUredjaja), the server's clock
-'   (CloudCommon GetSQLDate), a to-do's delete (CloudCommon ToDo_Snimi with iNacin 3) and the dashboard's to-dos (CloudDashboard
-'   Dashboard_ToDoList: the user's, as ToDo_List reads them).
+' - The fiscal devices' count per partner and status (CloudAlati Fiskalizacija_BrojUredjaja) and a device's technical
+'   tickets (Fiskalizacija_PopulateGRID_Tehnicki: the CRM's kept tasks, CRMTask of Podforme8.vb, of its IBFU and partner).
+' - The code lists' own export read back (CloudSifrarnici2 Import_Racuna_XML: the countries', cantons' and municipalities'
+'   rows, with their public revenues' accounts, into the kept Drzave, Kantoni, Gradovi by id).
+' - The server's clock (CloudCommon GetSQLDate), a to-do's delete (CloudCommon ToDo_Snimi with iNacin 3) and the dashboard's
+'   to-dos (CloudDashboard Dashboard_ToDoList: the user's, as ToDo_List reads them).
 ' A read whose own family is kept (a seed of its own) is answered from it, as any other read.
 Partial Public Class Store
 

@@ -20,6 +20,9 @@
 '   check before it (GKNalog_ImportXML_ProvjeraPostojanja: how many lines the order VN, number and year keeps); the
 '   collective invoice's posting (CloudRM FakturaZbirna_Knjizi: the buyer's invoices of the period as one document of the
 '   order sent, KnjiziZbirnuFakturu below).
+' - The partners' debt limits (CloudRMServisi3 Limiti_PopulateGrid: each limit with its partner's balance from the day it
+'   holds, as the till's MaksimalniDugPartnera_Preostalo, Kasa.vb) and the month's payroll for the SOX template
+'   (CloudAlati NOKIA_Payroll: the kept payroll lines of the year and month with their workers' cards and bases).
 ' - The code lists (CloudSifrarnici, CloudSifrarnici2): a partner's new code (PromjenaSifre_Partneri, as Podforme3.vb gives
 '   an article one: merged into an existing code the old partner goes); the sheets' imports (Partneri_ImportExcel_Novi by
 '   P_SIFRA, ObrJed_ImportExcel_Novi by OJ_ID: Nacin 0 adds the rows of new codes, 1 gives the rows kept the values sent,
