@@ -20,6 +20,9 @@
 '   check before it (GKNalog_ImportXML_ProvjeraPostojanja: how many lines the order VN, number and year keeps); the
 '   collective invoice's posting (CloudRM FakturaZbirna_Knjizi: the buyer's invoices of the period as one document of the
 '   order sent, KnjiziZbirnuFakturu below).
+' - The partners' debt limits (CloudRMServisi3 Limiti_PopulateGrid: each limit with its partner's balance from the day it
+'   holds, as the till's MaksimalniDugPartnera_Preostalo, Kasa.vb) and the month's payroll for the SOX template
+'   (CloudAlati NOKIA_Payroll: the kept payroll lines of the year and month with their workers' cards and bases).
 ' - The code lists (CloudSifrarnici, CloudSifrarnici2): a partner's new code (PromjenaSifre_Partneri, as Podforme3.vb gives
 '   an article one: merged into an existing code the old partner goes); the sheets' imports (Partneri_ImportExcel_Novi by
 '   P_SIFRA, ObrJed_ImportExcel_Novi by OJ_ID: Nacin 0 adds the rows of new codes, 1 gives the rows kept the values sent,
@@ -114,6 +117,33 @@ Partial Public Class Store
                 Dim sifrarnik = {({"Partneri", "P_SIFRA"}), ({"ObrJed", "OJ_ID"}), ({"Sheme", Nothing})}(Array.IndexOf({"Partneri", "ObrJed", "ShemeKnjizenja"}, op.Name.Substring(0, op.Name.IndexOf("_"c))))
                 UvozSifrarnika(firma, sifrarnik(0), sifrarnik(1), CType(ulaz("DS"), DataSet).Tables(0), CInt(ulaz("Nacin")) <> 0)
                 Return gotovo
+            Case "Limiti_PopulateGrid"
+                ' The partners' debt limits (PartneriLimiti): each kept partner with a limit (P_MAKSIMALNIDUG, of the kind
+                ' P_MAXDUGTIP, holding from P_OTISAO, where the partner screen keeps the limit's day), its code, name and types;
+                ' used its balance from that day (as the till's MaksimalniDugPartnera_Preostalo, Kasa.vb: no rule names a kind's
+                ' own), the rest the limit less it. The kind's name is named nowhere: empty.
+                Dim t As New DataTable("Limiti")
+                For Each k In {"PARTNER", "PARTNERNAZIV", "PARTNERTIP", "PARTNERTIPPARTNERA", "MAXDUGTIPNAZIV", "MAXDUG", "ISKORISTENO", "OSTALO", "MAXDUGDATUM", "MAXDUGTIP"}
+                    t.Columns.Add(k, If({"MAXDUG", "ISKORISTENO", "OSTALO"}.Contains(k), GetType(Decimal), If(k = "MAXDUGDATUM", GetType(Date), GetType(String))))
+                Next
+                Dim partneri As List(Of DataRow)
+                SyncLock _lock
+                    partneri = Redovi(Kept(firma, "Partneri", False)).Where(Function(p) KasaIznos(p, "P_MAKSIMALNIDUG") <> 0).OrderBy(Function(p) Tekst(p, "P_SIFRA")).ToList()
+                End SyncLock
+                For Each p In partneri
+                    Dim dan = If(p.Table.Columns.Contains("P_OTISAO"), VrijednostKolone(p("P_OTISAO"), GetType(Date), Nothing), Nothing)
+                    Dim od = If(dan Is Nothing, Date.MinValue, CDate(dan).Date)
+                    Dim iskoristeno = SaldoPartnera(firma, p("P_SIFRA"), od, Date.MaxValue.Date)
+                    t.Rows.Add(Tekst(p, "P_SIFRA"), Tekst(p, "P_NAZIV"), Tekst(p, "P_TIP"), Tekst(p, "P_TIPPARTNERA"), "", KasaIznos(p, "P_MAKSIMALNIDUG"), iskoristeno,
+                               KasaIznos(p, "P_MAKSIMALNIDUG") - iskoristeno, If(od = Date.MinValue, CObj(DBNull.Value), od), Tekst(p, "P_MAXDUGTIP"))
+                Next
+                Dim ds As New DataSet("Limiti")
+                ds.Tables.Add(t)
+                Return New Dictionary(Of String, Object) From {{"", ds}}
+            Case "NOKIA_Payroll"
+                SyncLock _lock
+                    Return New Dictionary(Of String, Object) From {{"", NokiaPlate(firma, CInt(ulaz("Godina")), CInt(ulaz("Mjesec")))}, {"sMessage", ""}}
+                End SyncLock
             Case "ObrJed_DodijeliPartnere"
                 Dim sifre = CType(ulaz("DSPart"), DataSet).Tables(0).Rows.Cast(Of DataRow)().Select(Function(r) Convert.ToString(r("P_SIFRA"))).ToList()
                 SyncLock _lock
@@ -145,6 +175,58 @@ Partial Public Class Store
             ispis.Tables.Add(v)
         End SyncLock
         Return ispis
+    End Function
+
+    ''' <summary>
+    ''' The month's payroll as GKNokiaPayrollForm fills the SOX template with it: the kept lines (PlaceSta, Place.vb) of the
+    ''' payroll headers of that year and month (PLZ_MJESEC, 800 + the month as PlateExportNokia reads it), each with its
+    ''' worker's card. HeadCount: ICOUNT the workers; Totals: BRUTO, NETO and PIO (the employee's pension contribution) of
+    ''' the lines; BaseSalary: a line's worker (P_TIPPARTNERA, P_NAZIV, P_OBRJED, P_KOEFPLATE) with its PLS_BRUTO, PLS_NETO;
+    ''' Starters and Leavers: the month's workers who came (P_DOSAO) or left (P_OTISAO) in it; GrossMonthly: per base
+    ''' (PLOS_VEZA, PLOS_NAZIV of the bases' code list) the month's IZNOS (PRET, named nowhere, 0); AllWT: each line's bases
+    ''' as PlateExportNokia lists them, the worker, P_OBRJED, PLOS_VEZA, the base's name and IZNOS.
+    ''' </summary>
+    Private Function NokiaPlate(firma As String, godina As Integer, mjesec As Integer) As DataSet
+        Dim ds As New DataSet("DS")
+        Dim tabela = Function(ime As String, kolone As String()) As DataTable
+                         Dim t = ds.Tables.Add(ime)
+                         For Each k In kolone
+                             t.Columns.Add(k, If(k.StartsWith("PLS_") OrElse {"BRUTO", "NETO", "PIO", "P_KOEFPLATE", "IZNOS", "PRET"}.Contains(k), GetType(Decimal),
+                                              If(k = "ICOUNT", GetType(Integer), If(k = "P_DOSAO" OrElse k = "P_OTISAO", GetType(Date), GetType(String)))))
+                         Next
+                         Return t
+                     End Function
+        Dim radnik = {"P_TIPPARTNERA", "P_NAZIV"}
+        Dim broj = tabela("HeadCount", {"ICOUNT"}), ukupno = tabela("Totals", {"BRUTO", "NETO", "PIO"})
+        Dim osnovna = tabela("BaseSalary", radnik.Concat({"P_OBRJED", "P_KOEFPLATE", "PLS_BRUTO", "PLS_NETO"}).ToArray())
+        Dim dosli = tabela("Starters", radnik.Concat({"P_DOSAO", "P_KOEFPLATE"}).ToArray()), otisli = tabela("Leavers", radnik.Concat({"P_OTISAO"}).ToArray())
+        Dim mjesecno = tabela("GrossMonthly", {"PLOS_VEZA", "PLOS_NAZIV", "IZNOS", "PRET"}), sve = tabela("AllWT", radnik.Concat({"P_OBRJED", "PLOS_VEZA", "PLOS_NAZIV", "IZNOS"}).ToArray())
+        Dim zaglavlja = SSRedovi(firma, "ObracunPlata").Where(Function(z) KasaIznos(z, "PLZ_GODINA") = godina AndAlso KasaIznos(z, "PLZ_MJESEC") Mod 100 = mjesec).Select(Function(z) Tekst(z, "PLZ_ID")).ToList()
+        Dim place = PlaceTabele(firma)
+        Dim linije = place.Tables("PlateStavke").Rows.Cast(Of DataRow)().Where(Function(s) zaglavlja.Contains(Tekst(s, "PLZ_ID"))).OrderBy(Function(s) Tekst(s, "PLS_RADNIK")).ToList()
+        Dim dan = Function(p As DataRow, k As String) VrijednostKolone(If(p IsNot Nothing AndAlso p.Table.Columns.Contains(k), p(k), Nothing), GetType(Date), Nothing)
+        Dim uMjesecu = Function(d As Object) d IsNot Nothing AndAlso CDate(d).Year = godina AndAlso CDate(d).Month = mjesec
+        Dim osnovice As New List(Of Tuple(Of String, String, Decimal))
+        For Each g In linije.GroupBy(Function(s) Tekst(s, "PLS_RADNIK"))
+            Dim p = PlataRadnik(firma, g.Key)
+            If uMjesecu(dan(p, "P_DOSAO")) Then dosli.Rows.Add(Tekst(p, "P_TIPPARTNERA"), Tekst(p, "P_NAZIV"), dan(p, "P_DOSAO"), KasaIznos(p, "P_KOEFPLATE"))
+            If uMjesecu(dan(p, "P_OTISAO")) Then otisli.Rows.Add(Tekst(p, "P_TIPPARTNERA"), Tekst(p, "P_NAZIV"), dan(p, "P_OTISAO"))
+            For Each s In g
+                osnovna.Rows.Add(Tekst(p, "P_TIPPARTNERA"), Tekst(p, "P_NAZIV"), Tekst(p, "P_OBRJED"), KasaIznos(p, "P_KOEFPLATE"), KasaIznos(s, "PLS_BRUTO"), KasaIznos(s, "PLS_NETO"))
+                For Each o In PlataDjeca(place.Tables("Osnovice"), s("PLS_ID"))
+                    Dim sifra = Red(firma, "OsnoviceSifrarnik", "PLOS_ID", o("PLOS_ID"))
+                    Dim naziv = If(Tekst(o, "PLSO_NAZIV") <> "", Tekst(o, "PLSO_NAZIV"), Tekst(sifra, "PLOS_NAZIV"))
+                    sve.Rows.Add(Tekst(p, "P_TIPPARTNERA"), Tekst(p, "P_NAZIV"), Tekst(p, "P_OBRJED"), Tekst(sifra, "PLOS_VEZA"), naziv, KasaIznos(o, "PLSO_IZNOS"))
+                    osnovice.Add(Tuple.Create(Tekst(sifra, "PLOS_VEZA"), naziv, KasaIznos(o, "PLSO_IZNOS")))
+                Next
+            Next
+        Next
+        broj.Rows.Add(linije.Select(Function(s) Tekst(s, "PLS_RADNIK")).Distinct().Count())
+        ukupno.Rows.Add(linije.Sum(Function(s) KasaIznos(s, "PLS_BRUTO")), linije.Sum(Function(s) KasaIznos(s, "PLS_NETO")), linije.Sum(Function(s) KasaIznos(s, "PLS_PIOR_IZNOS")))
+        For Each g In osnovice.GroupBy(Function(o) o.Item1 & "|" & o.Item2)
+            mjesecno.Rows.Add(g.First().Item1, g.First().Item2, g.Sum(Function(o) o.Item3), 0D)
+        Next
+        Return ds
     End Function
 
     ''' <summary>Removes the kept payment orders of a type (the previous ones a creation replaces).</summary>
