@@ -1,10 +1,443 @@
-' Stand-in cloud server: the invoices', orders' and deliveries' prints, checks and actions.
-
+' Stand-in cloud server: the invoices', orders' and deliveries' prints, checks and actions, worked out from the goods
+' documents Roba.vb keeps (family Robno, tblRMZag / tblRMSta), the reversals Reversi.vb keeps (family Reversi), the
+' incoming invoices Store.vb keeps (family UF) and the code lists (Artikli, Partneri, Gradovi, Kantoni, Drzave).
+' The checks: a document's number already used in its warehouse, kind and year (CloudRM DaLiFakturaSaOvimBrojemVecPostoji:
+' how many other headers carry it) and a supplier's invoice number already entered for the partner in that year
+' (DaLiUlaznaFakturaVecPostoji: how many other incoming invoices carry it).
+' The prints: the issue slip of an invoice (CloudRM PrintIzdatnica, RMIzdatnica's table IzdatnicaDT: the invoice's print
+' rows as PrintFaktura gives them under the slip's names, with the partner's card, each article's stock in the warehouse
+' as STANJE and the line's discount percent as POPUSTPOS); the invoice's cash receipt order (CloudRMServisi2
+' PrintFaktura_NalogBlagajni, table Faktura: one row, the number, date, partner's card and the lines' gross total); a
+' supplier return's invoice (CloudRM PrintFaktura_Kalk: as PrintFaktura, quantity and amounts from the calculation lines'
+' RMS_ULAZ columns, as PrintNarudzba reads an order's); the reversal's print (CloudRMServisi7 PrintRevers, table DTRevers:
+' each kept line of the reversal with its header's REZ_ columns and its article's catalogue number; JUZER empty).
+' The instalment plan's print (CloudRM Fakture_OP_Report: the plan Podforme.vb keeps, RBR, DATUM, RATA, PLACENO, RAZLIKA,
+' and the invoice's number, date, "code - name" of the partner, recipient and its lines' values) and its closing
+' (Fakture_OP_Zatvori_PoRacunu / _Hronoloski: what the ledger's kept lines closed of the invoice, Zatvaranja.vb's reading
+' per document or chronologically, paid off the instalments in their order into FAO_PLACENO).
+' The lines' actions of the invoice screen: merging the lines of one code (CloudRMServisi3 Fakture_SpojiIsteSifre), of one
+' code, price and discount (Fakture_SpojiSrodneStavke), the lines sent into the focused one (Fakture_SpojiSelektirane,
+' Fakture_SpojiUFokusiranuStavku): the first line keeps its prices, its quantities and values become the sums, the
+' others go; each line's additional text from its article's description, ART_HTMLOPIS (CloudRM AzurirajDodatniTekst).
+' The headers' actions: a new date for the headers sent (CloudRM5 PromjeniDatumFakrPred), a new partner (and recipient)
+' for them (CloudRMServisi PromjenaPartneraNaDokumentu). The reversals' sub-kinds already used (CloudRMServisi7
+' Reversi_MRU: the kept headers' distinct REZ_PodVD).
 Partial Public Class Store
 
     ''' <summary>The answer of an operation of this part, or Nothing for any other operation.</summary>
     Private Function Fakture(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        Dim v = Function(k As String) If(ulaz.ContainsKey(k), ulaz(k), Nothing)
+        Dim s = Function(k As String) Convert.ToString(v(k))
+        Select Case op.Name
+            Case "DaLiFakturaSaOvimBrojemVecPostoji"
+                Dim broj = FaktZaglavlja(firma).Where(Function(z) Tekst(z, "RMZ_SKLADISTE") = s("Skladiste") AndAlso Tekst(z, "RMZ_VD") = s("VD") AndAlso Tekst(z, "RMZ_DOK") = s("BrojDokumenta") AndAlso
+                                                          Tekst(z, "RMZ_ID") <> s("idZagalavljaZbogModify") AndAlso Tekst(z, "RMZ_DATDOK") <> "" AndAlso CDate(z("RMZ_DATDOK")).Year = CInt(v("Godina"))).Count()
+                Return New Dictionary(Of String, Object) From {{"", CShort(broj)}}
+            Case "DaLiUlaznaFakturaVecPostoji"
+                Dim broj = 0
+                SyncLock _lock
+                    Dim uf = Kept(firma, "UF", False)
+                    If uf IsNot Nothing AndAlso uf.Tables.Contains("Zaglavlja") Then
+                        broj = uf.Tables("Zaglavlja").Rows.Cast(Of DataRow)().Count(Function(z) Tekst(z, "RMZ_DOKPRATECI") = s("brojFakture") AndAlso Tekst(z, "RMZ_PARTNER") = s("PARTNER") AndAlso
+                                                                                       Tekst(z, "RMZ_ID") <> s("idZagZbogModify") AndAlso Tekst(z, "RMZ_DATDOK") <> "" AndAlso CDate(z("RMZ_DATDOK")).Year = CInt(v("godinaDokumenta")))
+                    End If
+                End SyncLock
+                Return New Dictionary(Of String, Object) From {{"", CShort(broj)}}
+            Case "PrintIzdatnica"
+                Return New Dictionary(Of String, Object) From {{"", FaktIzdatnica(firma, CInt(v("FazID")), v("xSortirano"))}}
+            Case "PrintFaktura_NalogBlagajni"
+                Return New Dictionary(Of String, Object) From {{"", FaktNalogBlagajni(firma, CInt(v("ZagID")))}, {"sMessage", ""}}
+            Case "PrintFaktura_Kalk"
+                Dim ispis = FaktIspis(firma, v("FazID"), Nothing)
+                Dim t = ispis.Tables("Faktura")
+                Dim stavke As DataRow()
+                SyncLock _lock
+                    stavke = RobnaTabela(Kept(firma, "Robno", True), "tblRMSta").Select("RMZ_ID = " & CInt(v("FazID"))) ' in the order PrintFaktura numbers them (RBR)
+                End SyncLock
+                For Each red As DataRow In t.Rows
+                    Dim st = stavke(CInt(red("RBR")) - 1)
+                    For Each k In {({"KOL", "RMS_ULAZ"}), ({"OSNOVICA", "RMS_ULAZVPV"}), ({"IZNOSBEZ", "RMS_ULAZVPV"}), ({"IZNOSSA", "RMS_ULAZMPV"}), ({"POREZ_PRECIZNI", "RMS_ULAZPOREZV"})}
+                        red(k(0)) = FaktBroj(st, k(1))
+                    Next
+                    If CDec(red("KOL")) <> 0 Then red("CIJENAPOPUSTBEZ") = CDec(red("IZNOSBEZ")) / CDec(red("KOL")) : red("CIJENAPOPUSTSA") = CDec(red("IZNOSSA")) / CDec(red("KOL"))
+                    red("POPUST_IZNOS") = CDec(red("CIJENABEZ")) * CDec(red("KOL")) - CDec(red("IZNOSBEZ"))
+                Next
+                Poredaj(t, v("xSortirano"), Function(k) If(k = "SKC_OPIS", "LOKACIJA", IspisnaKolona(k)), "RBR")
+                Return New Dictionary(Of String, Object) From {{"", ispis}}
+            Case "PrintRevers"
+                Return New Dictionary(Of String, Object) From {{"", FaktIspisReversa(firma, CInt(v("iID")))}}
+            Case "Reversi_MRU"
+                Dim t As New DataTable("MRU")
+                t.Columns.Add("REZ_PodVD")
+                SyncLock _lock
+                    Dim ds = Kept(firma, "Reversi", False)
+                    If ds IsNot Nothing AndAlso ds.Tables.Contains("tblRMRevZag") Then
+                        For Each podVD In ds.Tables("tblRMRevZag").Rows.Cast(Of DataRow)().Select(Function(z) Tekst(z, "REZ_PodVD")).Where(Function(x) x <> "").Distinct().OrderBy(Function(x) x)
+                            t.Rows.Add(podVD)
+                        Next
+                    End If
+                End SyncLock
+                Dim odgovor As New DataSet("MRU") : odgovor.Tables.Add(t)
+                Return New Dictionary(Of String, Object) From {{"", odgovor}}
+            Case "Fakture_OP_Report"
+                Return FaktOtplatniPlan(firma, CInt(v("RMZ_ID")))
+            Case "Fakture_OP_Zatvori_PoRacunu", "Fakture_OP_Zatvori_Hronoloski"
+                FaktZatvoriPlan(firma, CInt(v("RMZ_ID")), s("BrojFakture"), s("PartnerID"), op.Name.EndsWith("Hronoloski"))
+                Return New Dictionary(Of String, Object) From {{"", ""}}
+            Case "Fakture_SpojiIsteSifre", "Fakture_SpojiSrodneStavke", "Fakture_SpojiSelektirane", "Fakture_SpojiUFokusiranuStavku"
+                FaktSpojiStavke(firma, CInt(v("FazID")), op.Name, v("FocusedStaID"), s("NizStavki"))
+                Return New Dictionary(Of String, Object) From {{"", ""}}
+            Case "AzurirajDodatniTekst"
+                SyncLock _lock
+                    For Each st In FaktStavke(firma, CInt(v("ZagID")))
+                        Dim a = Red(firma, "Artikli", "ART_SIFRA", st("RMS_SIFRA"))
+                        If a IsNot Nothing Then st("RMS_DODATNIOPIS") = Tekst(a, "ART_HTMLOPIS")
+                    Next
+                End SyncLock
+                Return New Dictionary(Of String, Object) From {{"", ""}}
+            Case "PromjeniDatumFakrPred", "PromjenaPartneraNaDokumentu"
+                Dim ids = FaktIdovi(v(If(op.Name = "PromjeniDatumFakrPred", "NizZagID", "xNizID")))
+                SyncLock _lock
+                    For Each z In FaktZaglavlja(firma).Where(Function(x) ids.Contains(Tekst(x, "RMZ_ID")))
+                        If op.Name = "PromjeniDatumFakrPred" Then
+                            z("RMZ_DATDOK") = CDate(v("Datum")).Date
+                        Else
+                            z("RMZ_PARTNER") = s("NoviPartner") : z("PARTNERNAZIV") = NazivPartnera(firma, s("NoviPartner"))
+                            If True.Equals(v("PromjeniPrimaoca")) Then z("RMZ_PRIMALAC") = s("NoviPartner") : z("PRIMALACNAZIV") = z("PARTNERNAZIV")
+                        End If
+                    Next
+                End SyncLock
+                Return New Dictionary(Of String, Object) From {{"", ""}}
+            Case "StanjeArtiklaPoSkladistima"
+                Return Odgovor(op, New Dictionary(Of String, Object) From {{"retDS", FaktStanjaPoSkladistima(firma, s("Sifra"), CInt(v("SkladID")), CDate(v("Datum")), s("StavkaID"))}, {"sMessage", ""}})
+            Case "StanjeSaldoArtiklaNaSkladistu"
+                Return Odgovor(op, New Dictionary(Of String, Object) From {{"XDT", FaktStanjaPoSkladistima(firma, s("Sifra"), CInt(v("Skladiste")), CDate(v("Datum")), "", CInt(v("VS")) = 2)}, {"sOdgovor", ""}})
+            Case "Artikal_ZadnjaProdaja"
+                Return New Dictionary(Of String, Object) From {{"", FaktZadnjaProdaja(firma, CInt(v("Skladiste")), s("Partner"), s("Sifra"), s("ovajRMSID"))}}
+            Case "Artikal_ZadnjaNabavka"
+                Dim minMarza = 0D, stanje = 0D
+                Dim tekst = FaktZadnjaNabavka(firma, CInt(v("Skladiste")), s("Partner"), s("Sifra"), s("ovajRMSID"), minMarza, stanje)
+                Return New Dictionary(Of String, Object) From {{"", tekst}, {"decMinMarza", minMarza}, {"decStanje", stanje}}
+        End Select
         Return Nothing
     End Function
+
+    ''' <summary>The kept goods headers (tblRMZag of Robno).</summary>
+    Private Function FaktZaglavlja(firma As String) As List(Of DataRow)
+        SyncLock _lock
+            Return RobnaTabela(Kept(firma, "Robno", True), "tblRMZag").Rows.Cast(Of DataRow)().ToList()
+        End SyncLock
+    End Function
+
+    ''' <summary>The kept lines of a goods header, in their order (RMS_ID).</summary>
+    Private Function FaktStavke(firma As String, zagId As Integer) As DataRow()
+        SyncLock _lock
+            Return RobnaTabela(Kept(firma, "Robno", True), "tblRMSta").Select("RMZ_ID = " & zagId, "RMS_ID")
+        End SyncLock
+    End Function
+
+    ''' <summary>The kept lines with their headers (the lines whose header is kept).</summary>
+    Private Function FaktLinije(firma As String) As List(Of Tuple(Of DataRow, DataRow))
+        SyncLock _lock
+            Dim zaglavlja = FaktZaglavlja(firma).ToDictionary(Function(z) Tekst(z, "RMZ_ID"))
+            Return RobnaTabela(Kept(firma, "Robno", True), "tblRMSta").Rows.Cast(Of DataRow)().Where(Function(x) zaglavlja.ContainsKey(Tekst(x, "RMZ_ID"))).
+                Select(Function(x) Tuple.Create(zaglavlja(Tekst(x, "RMZ_ID")), x)).ToList()
+        End SyncLock
+    End Function
+
+    ''' <summary>
+    ''' An article's stock per warehouse on the day (the kept warehouses, or the one sent; lines of headers dated by the day,
+    ''' the line being edited left out): STANJE in less out of every document but the orders and pro-formas, ULAZI what
+    ''' the supplier orders (kind 11) order, PREDRACUNI what the pro-formas (3x) and IZLAZI what the customer orders (12, 13)
+    ''' hold (an order keeps its quantity in RMS_ULAZ), RASPOLOZIVO the stock less those two; SALDO the stock's value (at the
+    ''' retail value for a retail warehouse, else the purchase value) and CIJENA that value per unit.
+    ''' </summary>
+    Private Function FaktStanjaPoSkladistima(firma As String, sifra As String, skladiste As Integer, naDan As Date, bezStavke As String, Optional maloprodaja As Boolean = False) As DataTable
+        Dim t As New DataTable("Stanja")
+        t.Columns.Add("RMZ_SKLADISTE", GetType(Integer)) : t.Columns.Add("SKL_NAZIV")
+        For Each k In {"STANJE", "ULAZI", "PREDRACUNI", "IZLAZI", "RASPOLOZIVO", "SALDO", "CIJENA"}
+            t.Columns.Add(k, GetType(Decimal))
+        Next
+        Dim linije = FaktLinije(firma).Where(Function(x) Tekst(x.Item2, "RMS_SIFRA") = sifra AndAlso Tekst(x.Item2, "RMS_ID") <> bezStavke AndAlso
+                                                 (Tekst(x.Item1, "RMZ_DATDOK") = "" OrElse CDate(x.Item1("RMZ_DATDOK")).Date <= naDan.Date)).ToList()
+        SyncLock _lock
+            For Each sk In Redovi(Kept(firma, "Sklad", False)).Where(Function(x) skladiste <= 0 OrElse Tekst(x, "SKL_ID") = CStr(skladiste))
+                Dim svoje = linije.Where(Function(x) Tekst(x.Item1, "RMZ_SKLADISTE") = Tekst(sk, "SKL_ID")).ToList()
+                Dim vrsta = Function(x As Tuple(Of DataRow, DataRow)) CInt(FaktBroj(x.Item1, "RMZ_VD"))
+                Dim zbir = Function(uslov As Func(Of Integer, Boolean), k As String) svoje.Where(Function(x) uslov(vrsta(x))).Sum(Function(x) FaktBroj(x.Item2, k))
+                Dim robne = Function(vd As Integer) Not {1, 3}.Contains(vd \ 10)
+                Dim stanje = zbir(robne, "RMS_ULAZ") - zbir(robne, "RMS_IZLAZ")
+                Dim saldo = zbir(robne, If(maloprodaja, "RMS_ULAZMPV", "RMS_ULAZNV")) - zbir(robne, If(maloprodaja, "RMS_IZLAZMPV", "RMS_IZLAZNV"))
+                Dim predracuni = zbir(Function(vd) vd \ 10 = 3, "RMS_IZLAZ"), izlazi = zbir(Function(vd) vd = 12 OrElse vd = 13, "RMS_ULAZ")
+                t.Rows.Add(sk("SKL_ID"), sk("SKL_NAZIV"), stanje, zbir(Function(vd) vd = 11, "RMS_ULAZ"), predracuni, izlazi, stanje - predracuni - izlazi, saldo, If(stanje = 0D, 0D, Math.Round(saldo / stanje, 4)))
+            Next
+        End SyncLock
+        Return t
+    End Function
+
+    ''' <summary>A number as the info texts write it (invariant, two decimals at least).</summary>
+    Private Shared Function FaktIznos(d As Decimal) As String
+        Return d.ToString("0.00##", Globalization.CultureInfo.InvariantCulture)
+    End Function
+
+    ''' <summary>
+    ''' An article's last sales as text, newest first, a line each in the columns FaktureSchedule's heading names: the
+    ''' invoice (kinds 2x; of the warehouse, 0 every one, and of the partner when one is sent; not the line sent), its
+    ''' day, quantity, VPC, discount %, VPC less the discount, MPC and MPC less the discount.
+    ''' </summary>
+    Private Function FaktZadnjaProdaja(firma As String, skladiste As Integer, partner As String, sifra As String, bezStavke As String) As String
+        Dim sb As New Text.StringBuilder
+        For Each x In FaktLinije(firma).Where(Function(l) CInt(FaktBroj(l.Item1, "RMZ_VD")) \ 10 = 2 AndAlso Tekst(l.Item2, "RMS_SIFRA") = sifra AndAlso Tekst(l.Item2, "RMS_ID") <> bezStavke AndAlso
+                                                  (skladiste = 0 OrElse Tekst(l.Item1, "RMZ_SKLADISTE") = CStr(skladiste)) AndAlso (partner = "" OrElse Tekst(l.Item1, "RMZ_PARTNER") = partner)).
+                                            OrderByDescending(Function(l) If(Tekst(l.Item1, "RMZ_DATDOK") = "", Date.MinValue, CDate(l.Item1("RMZ_DATDOK")))).ThenByDescending(Function(l) CInt(l.Item2("RMS_ID")))
+            Dim popust = FaktBroj(x.Item2, "RMS_POPUSTPOS")
+            Dim neto = Function(c As Decimal) c * (1D - popust / 100D)
+            sb.Append(Tekst(x.Item1, "RMZ_DOK").PadRight(20)).Append(If(Tekst(x.Item1, "RMZ_DATDOK") = "", "", CDate(x.Item1("RMZ_DATDOK")).ToString("dd.MM.yyyy")).PadRight(11))
+            sb.Append(FaktIznos(FaktBroj(x.Item2, "RMS_IZLAZ")).PadLeft(11)).Append(FaktIznos(FaktBroj(x.Item2, "RMS_VPC")).PadLeft(11)).Append(FaktIznos(popust).PadLeft(10))
+            sb.Append(FaktIznos(neto(FaktBroj(x.Item2, "RMS_VPC"))).PadLeft(11)).Append(FaktIznos(FaktBroj(x.Item2, "RMS_MPC")).PadLeft(10)).Append(FaktIznos(neto(FaktBroj(x.Item2, "RMS_MPC"))).PadLeft(10)).Append(vbCrLf)
+        Next
+        Return sb.ToString()
+    End Function
+
+    ''' <summary>
+    ''' An article's last purchase as text: the last kept calculation line (kinds 6x) bringing it in, in the warehouse sent (a
+    ''' negative one: in the other warehouses) and from the partner when one is sent, with its supplier, document, day,
+    ''' quantity and purchase price; then the price list's figures of the warehouse under the markers KalkulacijeForm reads
+    ''' ("VPC Cjen.:", "MPC Cjen.:", "Marža % :" the VPC's margin over the price list's purchase price, "Min.Marža:",
+    ''' "Stanje:"). The minimal margin and the stock in the warehouse also as the ByRef values.
+    ''' </summary>
+    Private Function FaktZadnjaNabavka(firma As String, skladiste As Integer, partner As String, sifra As String, bezStavke As String, ByRef minMarza As Decimal, ByRef stanje As Decimal) As String
+        Dim sklad = CStr(Math.Abs(skladiste))
+        Dim zadnja = FaktLinije(firma).Where(Function(l) CInt(FaktBroj(l.Item1, "RMZ_VD")) \ 10 = 6 AndAlso Tekst(l.Item2, "RMS_SIFRA") = sifra AndAlso FaktBroj(l.Item2, "RMS_ULAZ") > 0D AndAlso
+                                                 Tekst(l.Item2, "RMS_ID") <> bezStavke AndAlso (Tekst(l.Item1, "RMZ_SKLADISTE") = sklad) = (skladiste > 0) AndAlso (partner = "" OrElse Tekst(l.Item1, "RMZ_PARTNER") = partner)).
+                                           OrderByDescending(Function(l) If(Tekst(l.Item1, "RMZ_DATDOK") = "", Date.MinValue, CDate(l.Item1("RMZ_DATDOK")))).ThenByDescending(Function(l) CInt(l.Item2("RMS_ID"))).FirstOrDefault()
+        Dim sb As New Text.StringBuilder
+        If zadnja IsNot Nothing Then
+            sb.Append(Tekst(zadnja.Item1, "RMZ_PARTNER")).Append(" ").Append(NazivPartnera(firma, Tekst(zadnja.Item1, "RMZ_PARTNER"))).Append(vbCrLf)
+            sb.Append(Tekst(zadnja.Item1, "RMZ_DOK")).Append("  ").Append(If(Tekst(zadnja.Item1, "RMZ_DATDOK") = "", "", CDate(zadnja.Item1("RMZ_DATDOK")).ToString("dd.MM.yyyy"))).Append(vbCrLf)
+            sb.Append("Kol.: ").Append(FaktIznos(FaktBroj(zadnja.Item2, "RMS_ULAZ"))).Append(" | NC: ").Append(FaktIznos(FaktBroj(zadnja.Item2, "RMS_NC"))).Append(vbCrLf)
+        End If
+        Dim c As DataRow
+        SyncLock _lock
+            c = Redovi(Kept(firma, "SkladCijene_Stream", False)).FirstOrDefault(Function(x) Tekst(x, "SKC_SKLADISTE") = sklad AndAlso Tekst(x, "SKC_SIFRA") = sifra)
+        End SyncLock
+        Dim nc = FaktBroj(c, "SKC_NC"), vpc = FaktBroj(c, "SKC_CIJENABEZ")
+        minMarza = FaktBroj(c, "SKC_MINMARZA")
+        stanje = FaktStanje(firma, sklad, sifra)
+        sb.Append("VPC Cjen.: ").Append(FaktIznos(vpc)).Append(" | MPC Cjen.: ").Append(FaktIznos(FaktBroj(c, "SKC_CIJENASA"))).Append(vbCrLf)
+        sb.Append("Marža % : ").Append(FaktIznos(If(nc = 0D, 0D, Math.Round((vpc - nc) / nc * 100D, 2)))).Append(" | Min.Marža: ").Append(FaktIznos(minMarza)).Append(vbCrLf)
+        sb.Append("Stanje:    ").Append(FaktIznos(stanje)).Append(vbCrLf)
+        Return sb.ToString()
+    End Function
+
+    ''' <summary>A row's amount: 0 when the row, its column or its value is missing.</summary>
+    Private Shared Function FaktBroj(r As DataRow, k As String) As Decimal
+        If r Is Nothing OrElse Not r.Table.Columns.Contains(k) OrElse Convert.ToString(r(k)) = "" Then Return 0D
+        Return Convert.ToDecimal(r(k), Globalization.CultureInfo.InvariantCulture)
+    End Function
+
+    ''' <summary>The ids of a comma-separated list.</summary>
+    Private Shared Function FaktIdovi(v As Object) As List(Of String)
+        Return Convert.ToString(v).Split(","c).Select(Function(x) x.Trim()).Where(Function(x) x <> "").ToList()
+    End Function
+
+    ''' <summary>
+    ''' A partner's card as the prints name it: PARTNER_NAZIV, PARTNER_ULICA, PARTNER_ZIP, PARTNER_GRAD (the kept partner's
+    ''' city name, G_GRADIME), PARTNER_TEL, PARTNER_JMB (its JIB) and PARTNER_DRZAVA (the country of its city's canton, DR_IME).
+    ''' </summary>
+    Private Function FaktKarticaPartnera(firma As String, sifra As Object) As Dictionary(Of String, String)
+        SyncLock _lock
+            Dim p = Red(firma, "Partneri", "P_SIFRA", sifra)
+            Dim grad = Red(firma, "Gradovi", "GRAD_ID", Tekst(p, "P_GRADID"))
+            Dim kanton = Red(firma, "Kantoni", "KANTON_ID", Tekst(grad, "KANTON_ID"))
+            Dim drzava = Red(firma, "Drzave", "DRZAVA_ID", Tekst(kanton, "DRZAVA_ID"))
+            Return New Dictionary(Of String, String) From {{"PARTNER_NAZIV", Tekst(p, "P_NAZIV")}, {"PARTNER_ULICA", Tekst(p, "P_ULICA")}, {"PARTNER_ZIP", Tekst(p, "P_ZIP")},
+                {"PARTNER_GRAD", If(Tekst(p, "G_GRADIME") <> "", Tekst(p, "G_GRADIME"), Tekst(grad, "G_GRADIME"))}, {"PARTNER_TEL", Tekst(p, "P_TEL")}, {"PARTNER_JMB", Tekst(p, "P_JIB")},
+                {"PARTNER_DRZAVA", Tekst(If(drzava, Red(firma, "Drzave", "DRZAVA_ID", Tekst(p, "DRZAVA_ID"))), "DR_IME")}}
+        End SyncLock
+    End Function
+
+    ''' <summary>An article's stock in a warehouse: its kept lines in less out, of every document but the orders (kinds 1x) and pro-formas (3x).</summary>
+    Private Function FaktStanje(firma As String, skladiste As String, sifra As String) As Decimal
+        SyncLock _lock
+            Dim zaglavlja = FaktZaglavlja(firma).Where(Function(z) Tekst(z, "RMZ_SKLADISTE") = skladiste AndAlso Not {1, 3}.Contains(CInt(FaktBroj(z, "RMZ_VD")) \ 10)).Select(Function(z) Tekst(z, "RMZ_ID")).ToList()
+            Return RobnaTabela(Kept(firma, "Robno", True), "tblRMSta").Rows.Cast(Of DataRow)().Where(Function(x) Tekst(x, "RMS_SIFRA") = sifra AndAlso zaglavlja.Contains(Tekst(x, "RMZ_ID"))).
+                Sum(Function(x) FaktBroj(x, "RMS_ULAZ") - FaktBroj(x, "RMS_IZLAZ"))
+        End SyncLock
+    End Function
+
+    ''' <summary>An invoice's print data as CloudRM PrintFaktura gives it (Dokumenti.vb), in the sort sent.</summary>
+    Private Function FaktIspis(firma As String, fazId As Object, sort As Object) As DataSet
+        Return CType(Obradi(New Operacija With {.Name = "PrintFaktura", .Contract = "ICloudRM"}, New Dictionary(Of String, Object) From {{"FirmaID", firma}, {"FazID", fazId}, {"xSortirano", sort}})(""), DataSet)
+    End Function
+
+    ''' <summary>
+    ''' An invoice's issue slip (RMIzdatnica, table IzdatnicaDT): one row a line of the invoice's print (PrintFaktura) in the
+    ''' sort sent, under the slip's names (SIFRA, NAZIV, JM, KATBR, KOL ...), with the partner's card, the header's way of
+    ''' delivery (RMZ_ISPORUKA_NACIN, _BESPLATNA), the line's additional text and discount, the article's stock in the
+    ''' warehouse (STANJE); the way of payment is the header's number (RMZ_POS_STOL) as the order's print gives it; DATUM
+    ''' and ISPORUKA empty (the report fills ISPORUKA; what DATUM holds is named nowhere).
+    ''' </summary>
+    Private Function FaktIzdatnica(firma As String, fazId As Integer, sort As Object) As DataSet
+        Dim faktura = FaktIspis(firma, fazId, sort).Tables("Faktura")
+        Dim t As New DataTable("IzdatnicaDT")
+        Dim parovi = {({"DOK", "DOK"}), ({"DATDOK", "DATDOK"}), ({"NAPOMENA", "NAPOMENA"}), ({"RBR", "RBR"}), ({"SIFRA", "ARTIKAL_SIFRA"}), ({"NAZIV", "ARTIKAL_NAZIV"}), ({"KATBR", "ARTIKAL_KAT"}),
+                      ({"JM", "ARTIKAL_JM"}), ({"KOL", "KOL"}), ({"POPUSTPOS", "POPUSTPOS"}), ({"RMS_DODATNIOPIS", "DODATNIOPIS"}), ({"RMZ_ISPORUKA_NACIN", "RMZ_ISPORUKA_NACIN"}), ({"RMZ_ISPORUKA_BESPLATNA", "RMZ_ISPORUKA_BESPLATNA"})}
+        For Each par In parovi
+            t.Columns.Add(par(0), faktura.Columns(par(1)).DataType)
+        Next
+        For Each k In {"OBRJED", "NACINPLACANJA", "PARTNER_NAZIV", "PARTNER_ULICA", "PARTNER_ZIP", "PARTNER_TEL", "PARTNER_JMB", "PARTNER_DRZAVA", "ISPORUKA"}
+            t.Columns.Add(k)
+        Next
+        t.Columns.Add("STANJE", GetType(Decimal)) : t.Columns.Add("DATUM", GetType(Date))
+        Dim z = FaktZaglavlja(firma).FirstOrDefault(Function(x) Tekst(x, "RMZ_ID") = CStr(fazId))
+        Dim kartica = FaktKarticaPartnera(firma, If(z Is Nothing, Nothing, z("RMZ_PARTNER")))
+        For Each f As DataRow In faktura.Rows
+            Dim red = t.NewRow()
+            For Each par In parovi
+                red(par(0)) = f(par(1))
+            Next
+            For Each k In kartica.Keys.Where(Function(x) t.Columns.Contains(x))
+                red(k) = kartica(k)
+            Next
+            red("OBRJED") = Tekst(z, "RMZ_OBRJED") : red("NACINPLACANJA") = Tekst(z, "RMZ_POS_STOL") : red("ISPORUKA") = ""
+            red("STANJE") = FaktStanje(firma, Tekst(z, "RMZ_SKLADISTE"), Tekst(f, "ARTIKAL_SIFRA"))
+            t.Rows.Add(red)
+        Next
+        Dim odgovor As New DataSet("RMIzvjestaji1")
+        odgovor.Tables.Add(t)
+        Return odgovor
+    End Function
+
+    ''' <summary>An invoice's cash receipt order (RMFakturaNalogBlagajni, table Faktura): one row, its number, date, partner's card and the gross total of its lines.</summary>
+    Private Function FaktNalogBlagajni(firma As String, zagId As Integer) As DataSet
+        Dim t As New DataTable("Faktura")
+        For Each k In {"DOK", "PARTNER_NAZIV", "PARTNER_ULICA", "PARTNER_GRAD", "PARTNER_DRZAVA"}
+            t.Columns.Add(k)
+        Next
+        t.Columns.Add("DATDOK", GetType(Date)) : t.Columns.Add("IZNOSSA", GetType(Decimal))
+        Dim z = FaktZaglavlja(firma).FirstOrDefault(Function(x) Tekst(x, "RMZ_ID") = CStr(zagId))
+        If z IsNot Nothing Then
+            Dim kartica = FaktKarticaPartnera(firma, z("RMZ_PARTNER"))
+            t.Rows.Add(Tekst(z, "RMZ_DOK"), kartica("PARTNER_NAZIV"), kartica("PARTNER_ULICA"), kartica("PARTNER_GRAD"), kartica("PARTNER_DRZAVA"), z("RMZ_DATDOK"), FaktStavke(firma, zagId).Sum(Function(x) FaktBroj(x, "RMS_IZLAZMPV")))
+        End If
+        Dim odgovor As New DataSet("RMIzvjestaji1")
+        odgovor.Tables.Add(t)
+        Return odgovor
+    End Function
+
+    ''' <summary>A reversal's print (table DTRevers): each kept line of the header with its header's columns and its article's catalogue number (ART_KATBR, when the line keeps none); JUZER empty.</summary>
+    Private Function FaktIspisReversa(firma As String, rezId As Integer) As DataSet
+        Dim t As New DataTable("DTRevers")
+        SyncLock _lock
+            Dim ds = Kept(firma, "Reversi", False)
+            Dim zag = If(ds IsNot Nothing AndAlso ds.Tables.Contains("tblRMRevZag"), ds.Tables("tblRMRevZag"), New DataTable())
+            Dim sta = If(ds IsNot Nothing AndAlso ds.Tables.Contains("tblRMRevSta"), ds.Tables("tblRMRevSta"), New DataTable())
+            For Each izvor In {sta, zag}
+                For Each c As DataColumn In izvor.Columns
+                    If Not t.Columns.Contains(c.ColumnName) Then t.Columns.Add(c.ColumnName, c.DataType)
+                Next
+            Next
+            For Each k In {"ART_KATBR", "JUZER"}.Where(Function(x) Not t.Columns.Contains(x))
+                t.Columns.Add(k)
+            Next
+            Dim z = zag.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Tekst(x, "REZ_ID") = CStr(rezId))
+            If z IsNot Nothing Then
+                For Each st In sta.Rows.Cast(Of DataRow)().Where(Function(x) Tekst(x, "REZ_ID") = CStr(rezId)).OrderBy(Function(x) CInt(x("RES_ID")))
+                    Dim n = t.NewRow()
+                    For Each izvor In {z, st}
+                        For Each c As DataColumn In izvor.Table.Columns
+                            n(c.ColumnName) = izvor(c)
+                        Next
+                    Next
+                    ' The print names the kind of reversal by its number: a header kept without one is the general (0).
+                    If IsDBNull(n("REZ_VD")) Then n("REZ_VD") = 0
+                    If Tekst(st, "ART_KATBR") = "" Then n("ART_KATBR") = Tekst(Red(firma, "Artikli", "ART_SIFRA", st("RES_SIFRA")), "ART_KATBR")
+                    n("JUZER") = ""
+                    t.Rows.Add(n)
+                Next
+            End If
+        End SyncLock
+        Dim odgovor As New DataSet("DS_UCD1")
+        odgovor.Tables.Add(t)
+        Return odgovor
+    End Function
+
+    ''' <summary>
+    ''' Merges an invoice's lines: Fakture_SpojiIsteSifre those of one code, Fakture_SpojiSrodneStavke those of one code, price
+    ''' (RMS_VPC, RMS_MPC) and discount (RMS_POPUSTPOS), the other two the lines of the list into the focused line. The first
+    ''' line of a group keeps its prices; its quantities, values and discount amount become the group's sums; the others go.
+    ''' </summary>
+    Private Sub FaktSpojiStavke(firma As String, fazId As Integer, nacin As String, fokusirana As Object, niz As String)
+        SyncLock _lock
+            Dim stavke = FaktStavke(firma, fazId)
+            Dim grupe As IEnumerable(Of IEnumerable(Of DataRow))
+            Select Case nacin
+                Case "Fakture_SpojiIsteSifre" : grupe = stavke.GroupBy(Function(x) Tekst(x, "RMS_SIFRA")).Select(Function(g) g.AsEnumerable())
+                Case "Fakture_SpojiSrodneStavke" : grupe = stavke.GroupBy(Function(x) String.Join("|", Tekst(x, "RMS_SIFRA"), FaktBroj(x, "RMS_VPC"), FaktBroj(x, "RMS_MPC"), FaktBroj(x, "RMS_POPUSTPOS"))).Select(Function(g) g.AsEnumerable())
+                Case Else
+                    Dim ids = FaktIdovi(niz)
+                    Dim prva = stavke.FirstOrDefault(Function(x) Tekst(x, "RMS_ID") = Convert.ToString(fokusirana))
+                    If prva Is Nothing Then Exit Sub
+                    grupe = {({prva}).Concat(stavke.Where(Function(x) ids.Contains(Tekst(x, "RMS_ID")) AndAlso x IsNot prva))}
+            End Select
+            Dim zbirne = stavke(0).Table.Columns.Cast(Of DataColumn)().Where(Function(c) c.DataType Is GetType(Decimal) AndAlso (c.ColumnName.StartsWith("RMS_ULAZ") OrElse c.ColumnName.StartsWith("RMS_IZLAZ") OrElse c.ColumnName = "RMS_POPUSTV")).ToList()
+            For Each g In grupe.Select(Function(x) x.ToList()).Where(Function(x) x.Count > 1)
+                For Each c In zbirne
+                    g(0)(c) = g.Sum(Function(x) FaktBroj(x, c.ColumnName))
+                Next
+                For Each r In g.Skip(1)
+                    r.Table.Rows.Remove(r)
+                Next
+            Next
+        End SyncLock
+    End Sub
+
+    ''' <summary>
+    ''' An invoice's instalment plan as RMFaktureOtplatniReport prints it: table FaktureOtplatni_DT (RBR, DATUM, RATA, PLACENO,
+    ''' RAZLIKA) of the plan kept for it (OtplatniPlan, Podforme.vb); the invoice's number, date, "code - name" of its partner,
+    ''' its recipient and its lines' values without and with tax and the tax between them as the ByRef values.
+    ''' </summary>
+    Private Function FaktOtplatniPlan(firma As String, zagId As Integer) As Dictionary(Of String, Object)
+        Dim t As New DataTable("FaktureOtplatni_DT")
+        t.Columns.Add("RBR", GetType(Integer)) : t.Columns.Add("DATUM", GetType(Date))
+        For Each k In {"RATA", "PLACENO", "RAZLIKA"}
+            t.Columns.Add(k, GetType(Decimal))
+        Next
+        Dim z = FaktZaglavlja(firma).FirstOrDefault(Function(x) Tekst(x, "RMZ_ID") = CStr(zagId))
+        SyncLock _lock
+            Dim plan = Kept(firma, "OtplatniPlan", False)
+            If plan IsNot Nothing AndAlso plan.Tables.Contains("tblOtplatniPlan") Then
+                For Each r In plan.Tables("tblOtplatniPlan").Select("RMZ_ID = " & zagId, "FAO_RBR")
+                    t.Rows.Add(r("FAO_RBR"), r("FAO_DATUM"), FaktBroj(r, "FAO_RATA"), FaktBroj(r, "FAO_PLACENO"), FaktBroj(r, "FAO_RATA") - FaktBroj(r, "FAO_PLACENO"))
+                Next
+            End If
+        End SyncLock
+        Dim stavke = FaktStavke(firma, zagId)
+        Dim vpv = stavke.Sum(Function(x) FaktBroj(x, "RMS_IZLAZVPV")), mpv = stavke.Sum(Function(x) FaktBroj(x, "RMS_IZLAZMPV"))
+        Dim odgovor As New DataSet("RmIzvjestaji1")
+        odgovor.Tables.Add(t)
+        Return New Dictionary(Of String, Object) From {{"", odgovor}, {"BrojFakture", Tekst(z, "RMZ_DOK")}, {"DatumFakture", If(Tekst(z, "RMZ_DATDOK") = "", Date.MinValue, CDate(z("RMZ_DATDOK")))},
+                                                       {"Partner", Tekst(z, "RMZ_PARTNER") & " - " & NazivPartnera(firma, Tekst(z, "RMZ_PARTNER"))}, {"VPV", vpv}, {"MPV", mpv}, {"PDV", mpv - vpv},
+                                                       {"Primalac", Tekst(z, "RMZ_PRIMALACOPIS")}, {"sMessage", ""}}
+    End Function
+
+    ''' <summary>
+    ''' Closes an invoice's instalments by what the ledger's kept lines paid of it: the partner's customer documents
+    ''' (Zatvaranja.vb's reading, per document or chronologically) of the invoice's number give what is closed, paid off
+    ''' the instalments in their order (FAO_PLACENO).
+    ''' </summary>
+    Private Sub FaktZatvoriPlan(firma As String, zagId As Integer, brojFakture As String, partner As String, hronoloski As Boolean)
+        Dim placeno = DokumentiPartnera(firma, "152", Date.MaxValue, hronoloski, Function(r) Convert.ToString(r("GKM_PARTNER")) = partner).Where(Function(d) d.Dok = brojFakture AndAlso d.Iznos <> 0D).Sum(Function(d) d.Zatvoreno)
+        SyncLock _lock
+            Dim plan = Kept(firma, "OtplatniPlan", False)
+            If plan Is Nothing OrElse Not plan.Tables.Contains("tblOtplatniPlan") Then Exit Sub
+            For Each r In plan.Tables("tblOtplatniPlan").Select("RMZ_ID = " & zagId, "FAO_RBR")
+                r("FAO_PLACENO") = Math.Min(placeno, FaktBroj(r, "FAO_RATA"))
+                r("RAZLIKA") = FaktBroj(r, "FAO_RATA") - CDec(r("FAO_PLACENO"))
+                placeno -= CDec(r("FAO_PLACENO"))
+            Next
+        End SyncLock
+    End Sub
 
 End Class
