@@ -118,6 +118,118 @@ Partial Public Class Store
                 Dim minMarza = 0D, stanje = 0D
                 Dim tekst = FaktZadnjaNabavka(firma, CInt(v("Skladiste")), s("Partner"), s("Sifra"), s("ovajRMSID"), minMarza, stanje)
                 Return New Dictionary(Of String, Object) From {{"", tekst}, {"decMinMarza", minMarza}, {"decStanje", stanje}}
+            Case "Fakture_GlobalniPopust", "Fakture_PovratRobe_OsvjeziPredhodneCijene"
+                SyncLock _lock
+                    Dim z = FaktZaglavlja(firma).FirstOrDefault(Function(x) Tekst(x, "RMZ_ID") = s(If(op.Name = "Fakture_GlobalniPopust", "ZagID", "RMZ_ID")))
+                    For Each st In FaktStavke(firma, CInt(Val(Tekst(z, "RMZ_ID"))))
+                        If op.Name = "Fakture_GlobalniPopust" Then
+                            ' The percent on the base price (VrstaOsnovice 0) or on the price already discounted (1).
+                            Dim p = CDec(v("POPUSTPOS"))
+                            st("RMS_POPUSTPOS") = If(CInt(v("VrstaOsnovice")) = 1, 100D - (100D - FaktBroj(st, "RMS_POPUSTPOS")) * (100D - p) / 100D, FaktBroj(st, "RMS_POPUSTPOS") + p)
+                            st("RMS_POPUSTOPIS") = s("NAZIVPOPUSTA")
+                        Else
+                            ' The prices and discount of the partner's latest earlier line of the article on an invoice of this kind.
+                            Dim prije = FaktLinije(firma).Where(Function(l) Tekst(l.Item1, "RMZ_PARTNER") = s("RMZ_PARTNER") AndAlso Tekst(l.Item1, "RMZ_VD") = s("VD") AndAlso Tekst(l.Item1, "RMZ_ID") <> Tekst(z, "RMZ_ID") AndAlso
+                                                                      Tekst(l.Item2, "RMS_SIFRA") = Tekst(st, "RMS_SIFRA")).OrderByDescending(Function(l) If(Tekst(l.Item1, "RMZ_DATDOK") = "", Date.MinValue, CDate(l.Item1("RMZ_DATDOK")))).ThenByDescending(Function(l) CInt(l.Item2("RMS_ID"))).FirstOrDefault()
+                            If prije Is Nothing Then Continue For
+                            For Each k In {"RMS_NC", "RMS_VPC", "RMS_MPC", "RMS_POPUSTPOS"}
+                                st(k) = FaktBroj(prije.Item2, k)
+                            Next
+                        End If
+                        FaktPreracunaj(st)
+                    Next
+                End SyncLock
+                Return New Dictionary(Of String, Object) From {{"", ""}}
+            Case "NarudzbeDob_PotvrdiSveKolicine", "NarudzbeDob_PonistiPotvrdjeneKolicine", "NarudzbeDob_PonistiNC", "NaruzbeDob_DonesiNC", "OsvjeziNCnaFakturi"
+                SyncLock _lock
+                    Dim z = FaktZaglavlja(firma).FirstOrDefault(Function(x) Tekst(x, "RMZ_ID") = s("ZagID"))
+                    Dim sklad = If(s("SkladID") <> "" AndAlso s("SkladID") <> "0", s("SkladID"), Tekst(z, "RMZ_SKLADISTE"))
+                    Dim cijene = Redovi(Kept(firma, "SkladCijene_Stream", False))
+                    For Each st In FaktStavke(firma, CInt(v("ZagID")))
+                        Dim nc = FaktBroj(cijene.FirstOrDefault(Function(x) Tekst(x, "SKC_SKLADISTE") = sklad AndAlso Tekst(x, "SKC_SIFRA") = Tekst(st, "RMS_SIFRA")), "SKC_NC")
+                        Select Case op.Name
+                            Case "NarudzbeDob_PotvrdiSveKolicine" : st("RMS_IZLAZ") = FaktBroj(st, "RMS_ULAZ") ' an order's confirmed quantity is its line's RMS_IZLAZ (NarudzbeDobavForm)
+                            Case "NarudzbeDob_PonistiPotvrdjeneKolicine" : st("RMS_IZLAZ") = 0D
+                            Case "NarudzbeDob_PonistiNC" : st("RMS_NC") = 0D : st("RMS_ULAZNV") = 0D
+                            Case "NaruzbeDob_DonesiNC" : st("RMS_NC") = nc : st("RMS_ULAZNV") = FaktBroj(st, "RMS_ULAZ") * nc
+                            Case Else
+                                st("RMS_NC") = Math.Round(nc, Math.Max(0, CInt(v("locGZ"))))
+                                FaktPreracunaj(st)
+                        End Select
+                    Next
+                End SyncLock
+                Return New Dictionary(Of String, Object) From {{"", ""}}
+            Case "FaktureStavke_InvRazlike_PopulateGrid"
+                Return New Dictionary(Of String, Object) From {{"", FaktInvRazlike(firma, s("SkladID"), CDate(v("NaDan")))}}
+            Case "FaktureStavke_InvRazlike_NapraviStavke"
+                Dim poslano = CType(v("DSStavke"), DataSet)
+                SyncLock _lock
+                    For Each r In If(poslano Is Nothing OrElse poslano.Tables.Count = 0, New List(Of DataRow), Redovi(poslano))
+                        Dim razlika = FaktBroj(r, "KSTANJE") - FaktBroj(r, "NSTANJE")
+                        If razlika <> 0D Then FaktNovaStavka(firma, CInt(v("ZagID")), s("SkladID"), Tekst(r, "ART_SIFRA"), razlika)
+                    Next
+                End SyncLock
+                Return New Dictionary(Of String, Object) From {{"", ""}}
+            Case "UlazneFakture_GetStavkePartnera", "UlazneFakture_Copy_Paste"
+                Return FaktUlazne(op, firma, ulaz)
+            Case "PopulateGridDnevnihFakturaZaServise", "PopulateGridPredracunaZaServise", "PopulateGridNarudzbuKupacaZaServise"
+                ' The documents of the warehouse (Konto) in the year and month sent: the invoices or pro-formas of the kind sent,
+                ' or the customer orders of its page (12 wholesale, 13 retail), with their partner's name and lines' values.
+                Dim vd = CInt(v("VD"))
+                If op.Name = "PopulateGridNarudzbuKupacaZaServise" Then vd = If(vd Mod 10 = 2, 13, 12)
+                Dim t As New DataTable("Zaglavlja")
+                For Each k In {"RMZ_DOK", "RMZ_PARTNER", "PARTNERNAZIV", "RMZ_OBRJED", "RMZ_POS_SIFRAOSIGURANJA", "UGOVOR"}
+                    t.Columns.Add(k)
+                Next
+                t.Columns.Add("RMZ_ID", GetType(Integer)) : t.Columns.Add("RMZ_DATDOK", GetType(Date)) : t.Columns.Add("RMS_IZLAZVPV", GetType(Decimal)) : t.Columns.Add("RMS_IZLAZMPV", GetType(Decimal))
+                Dim strana = If(vd \ 10 = 1, "RMS_ULAZ", "RMS_IZLAZ")
+                For Each z In FaktZaglavlja(firma).Where(Function(x) Tekst(x, "RMZ_SKLADISTE") = s("Konto") AndAlso Tekst(x, "RMZ_VD") = CStr(vd) AndAlso Tekst(x, "RMZ_DATDOK") <> "" AndAlso
+                                                              CDate(x("RMZ_DATDOK")).Year = CInt(v("Godina")) AndAlso CDate(x("RMZ_DATDOK")).Month = CInt(v("Mjesec"))).OrderBy(Function(x) CDate(x("RMZ_DATDOK"))).ThenBy(Function(x) CInt(x("RMZ_ID")))
+                    Dim stavke = FaktStavke(firma, CInt(z("RMZ_ID")))
+                    Dim ugovor = Red(firma, "TenderiZag", "UG_ID", Tekst(z, "RMZ_REAL_UGOVORID"))
+                    t.Rows.Add(Tekst(z, "RMZ_DOK"), Tekst(z, "RMZ_PARTNER"), NazivPartnera(firma, Tekst(z, "RMZ_PARTNER")), Tekst(z, "RMZ_OBRJED"), Tekst(z, "RMZ_POS_SIFRAOSIGURANJA"), Tekst(ugovor, "UG_BROJUGOVORA"),
+                               z("RMZ_ID"), z("RMZ_DATDOK"), stavke.Sum(Function(x) FaktBroj(x, strana & "VPV")), stavke.Sum(Function(x) FaktBroj(x, strana & "MPV")))
+                Next
+                Return Odgovor(op, New Dictionary(Of String, Object) From {{"retDS", t}, {"sMessage", ""}})
+            Case "PrintNarudzbaDOB_Zbrino"
+                Return New Dictionary(Of String, Object) From {{"", FaktNarudzbeZbirno(op, firma, ulaz)}, {"sMessage", ""}}
+            Case "PrintLabele_Cjenovnik"
+                Return New Dictionary(Of String, Object) From {{"", FaktLabeleCjenovnika(op, firma, ulaz)}, {"sMessage", ""}}
+            Case "FEFO3_KnjigaRokova_PopulateGrid", "FEFO3_KnjigaRokova_PopulateGrid_MaleSifre"
+                Return New Dictionary(Of String, Object) From {{"", FaktKnjigaRokova(firma, If(op.Name.EndsWith("MaleSifre"), CInt(v("Godina")), 0))}, {"sMessage", ""}}
+            Case "FEFO3_StanjeArtikla"
+                ' The article's stock in the warehouse per expiry date (ROK), from the book's lines.
+                Dim knjiga = FaktKnjigaRokova(firma, 0).Tables(0)
+                Dim t As New DataTable("Stanje")
+                t.Columns.Add("ART_SIFRA") : t.Columns.Add("ART_NAZIV") : t.Columns.Add("ART_JM") : t.Columns.Add("ROK", GetType(Date)) : t.Columns.Add("STANJE", GetType(Decimal))
+                For Each g In knjiga.Rows.Cast(Of DataRow)().Where(Function(x) Tekst(x, "RMS_SIFRA") = s("malaSifra") AndAlso Tekst(x, "RMZ_SKLADISTE") = s("SkladID")).GroupBy(Function(x) CDate(x("RMS_ROK")).Date).OrderBy(Function(x) x.Key)
+                    t.Rows.Add(s("malaSifra"), g.First()("ART_NAZIV"), g.First()("ART_JM"), g.Key, g.Sum(Function(x) CDec(x("STANJE"))))
+                Next
+                Dim odgovor As New DataSet("DS") : odgovor.Tables.Add(t)
+                Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
+            Case "PopulateGridManagerIsporukaByte"
+                Dim ms As New IO.MemoryStream()
+                FaktIsporuke(firma, ulaz).WriteXml(ms, XmlWriteMode.WriteSchema)
+                Return Odgovor(op, New Dictionary(Of String, Object) From {{"Bajtovi", ms.ToArray()}, {"IsZip", False}, {"Odgovor", ""}})
+            Case "MenadzerIsporuka_OsvjeziIsporuke", "MenadzerIsporuka_OsvjeziIsporukeReversa"
+                ' The delivery fields of the rows sent (the manager's grid) written back to their kept headers.
+                Dim reversi = op.Name.EndsWith("Reversa")
+                Dim dt = TryCast(v("xDT"), DataTable)
+                Dim broj = 0
+                SyncLock _lock
+                    Dim rev = Kept(firma, "Reversi", True)
+                    Dim zaglavlja = If(reversi, If(rev.Tables.Contains("tblRMRevZag"), rev.Tables("tblRMRevZag").Rows.Cast(Of DataRow)().ToList(), New List(Of DataRow)), FaktZaglavlja(firma))
+                    Dim p = If(reversi, "REZ_", "RMZ_")
+                    For Each r In If(dt Is Nothing, New List(Of DataRow), dt.Rows.Cast(Of DataRow)().ToList())
+                        Dim z = zaglavlja.FirstOrDefault(Function(x) Tekst(x, p & "ID") = Tekst(r, p & "ID"))
+                        If z Is Nothing Then Continue For
+                        For Each k In {"ISPORUKA_NACIN", "ISPORUKA_STATUS", "ISPORUKA_BESPLATNA", "ISPORUKA_BROJ"}.Select(Function(x) p & x).Where(Function(x) dt.Columns.Contains(x) AndAlso z.Table.Columns.Contains(x))
+                            z(k) = r(k)
+                        Next
+                        broj += 1
+                    Next
+                End SyncLock
+                Return Odgovor(op, New Dictionary(Of String, Object) From {{"SMessgae", ""}, {"odgovor", broj}})
         End Select
         Return Nothing
     End Function
@@ -228,6 +340,224 @@ Partial Public Class Store
         sb.Append("Marža % : ").Append(FaktIznos(If(nc = 0D, 0D, Math.Round((vpc - nc) / nc * 100D, 2)))).Append(" | Min.Marža: ").Append(FaktIznos(minMarza)).Append(vbCrLf)
         sb.Append("Stanje:    ").Append(FaktIznos(stanje)).Append(vbCrLf)
         Return sb.ToString()
+    End Function
+
+    ''' <summary>A sales line's values from its quantity out, prices and discount %: the discount's amount, the values without and with tax, the tax and the margin over the purchase value.</summary>
+    Private Shared Sub FaktPreracunaj(st As DataRow)
+        Dim kol = FaktBroj(st, "RMS_IZLAZ"), popust = 1D - FaktBroj(st, "RMS_POPUSTPOS") / 100D
+        Dim vpv = Math.Round(kol * FaktBroj(st, "RMS_VPC") * popust, 2), mpv = Math.Round(kol * FaktBroj(st, "RMS_MPC") * popust, 2), nv = Math.Round(kol * FaktBroj(st, "RMS_NC"), 2)
+        st("RMS_POPUSTV") = Math.Round(kol * FaktBroj(st, "RMS_VPC"), 2) - vpv
+        st("RMS_IZLAZNV") = nv : st("RMS_IZLAZVPV") = vpv : st("RMS_IZLAZMPV") = mpv : st("RMS_IZLAZPOREZV") = mpv - vpv : st("RMS_IZLAZMARZAV") = vpv - nv
+        st("RMS_MARZA") = FaktBroj(st, "RMS_VPC") - FaktBroj(st, "RMS_NC")
+    End Sub
+
+    ''' <summary>A new sales line of the header: the article's quantity out at the warehouse's prices (SKC_NC, SKC_CIJENABEZ, SKC_CIJENASA), its tariff and the tariff's percent, its values worked out.</summary>
+    Private Sub FaktNovaStavka(firma As String, zagId As Integer, sklad As String, sifra As String, kolicina As Decimal)
+        SyncLock _lock
+            Dim ds = Kept(firma, "Robno", True)
+            Dim t = RobnaTabela(ds, "tblRMSta")
+            Dim c = Redovi(Kept(firma, "SkladCijene_Stream", False)).FirstOrDefault(Function(x) Tekst(x, "SKC_SKLADISTE") = sklad AndAlso Tekst(x, "SKC_SIFRA") = sifra)
+            Dim a = Red(firma, "Artikli", "ART_SIFRA", sifra)
+            Dim n = t.NewRow()
+            n("RMS_ID") = NajveciId(ds) + 1 : n("RMZ_ID") = zagId : n("RMS_SIFRA") = sifra : n("RMS_IZLAZ") = kolicina
+            n("RMS_NC") = FaktBroj(c, "SKC_NC") : n("RMS_VPC") = FaktBroj(c, "SKC_CIJENABEZ") : n("RMS_MPC") = FaktBroj(c, "SKC_CIJENASA") : n("RMS_POPUSTPOS") = 0D
+            n("RMS_TARIFA") = Tekst(a, "ART_TARIFA") : n("RMS_POREZPOS") = FaktBroj(Red(firma, "Tarife", "TAR_BROJ", Tekst(a, "ART_TARIFA")), "TAR_POSTO")
+            n("RMS_POREZ") = CDec(n("RMS_MPC")) - CDec(n("RMS_VPC"))
+            For Each k In {"ART_NAZIV", "ART_JM", "ART_KATBR"}.Where(Function(x) t.Columns.Contains(x))
+                n(k) = Tekst(a, k)
+            Next
+            FaktPreracunaj(n)
+            t.Rows.Add(n)
+        End SyncLock
+    End Sub
+
+    ''' <summary>
+    ''' The inventory differences' grid (FaktureInvRazlike): each article of the warehouse's price list or with kept lines
+    ''' there, its name, unit and group's name, KSTANJE its stock on the day and NSTANJE the counted stock (0: the screen
+    ''' takes the count typed or loaded from its file).
+    ''' </summary>
+    Private Function FaktInvRazlike(firma As String, sklad As String, naDan As Date) As DataSet
+        Dim t As New DataTable("InvRazlike")
+        For Each k In {"ART_SIFRA", "ART_NAZIV", "ART_JM", "AGP_NAZIV"}
+            t.Columns.Add(k)
+        Next
+        t.Columns.Add("KSTANJE", GetType(Decimal)) : t.Columns.Add("NSTANJE", GetType(Decimal))
+        Dim sifre As List(Of String)
+        SyncLock _lock
+            sifre = Redovi(Kept(firma, "SkladCijene_Stream", False)).Where(Function(x) Tekst(x, "SKC_SKLADISTE") = sklad).Select(Function(x) Tekst(x, "SKC_SIFRA")).
+                Concat(FaktLinije(firma).Where(Function(l) Tekst(l.Item1, "RMZ_SKLADISTE") = sklad).Select(Function(l) Tekst(l.Item2, "RMS_SIFRA"))).Distinct().OrderBy(Function(x) x).ToList()
+            For Each sifra In sifre
+                Dim a = Red(firma, "Artikli", "ART_SIFRA", sifra)
+                Dim stanje = FaktStanjaPoSkladistima(firma, sifra, CInt(Val(sklad)), naDan, "")
+                t.Rows.Add(sifra, Tekst(a, "ART_NAZIV"), Tekst(a, "ART_JM"), Tekst(Red(firma, "GrupeArtikala", "AGP_ID", Tekst(a, "ART_GRUPA")), "AGP_NAZIV"),
+                           If(stanje.Rows.Count = 0, 0D, CDec(stanje.Rows(0)("STANJE"))), 0D)
+            Next
+        End SyncLock
+        Dim odgovor As New DataSet("InvRazlike")
+        odgovor.Tables.Add(t)
+        Return odgovor
+    End Function
+
+    ''' <summary>
+    ''' The incoming invoices' own jobs (UlazneFaktureForm, family UF): a partner's lines (UlazneFakture_GetStavkePartnera: the
+    ''' cost lines of its latest kept invoice, RMS_SIFRA, ART_NAZIV, RMS_ULAZ) and an invoice's copy (UlazneFakture_Copy_Paste:
+    ''' its header and lines kept again under the next ids).
+    ''' </summary>
+    Private Function FaktUlazne(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        Dim t As New DataTable("Stavke")
+        t.Columns.Add("RMS_SIFRA") : t.Columns.Add("ART_NAZIV") : t.Columns.Add("RMS_ULAZ", GetType(Decimal))
+        SyncLock _lock
+            Dim uf = Kept(firma, "UF", False)
+            Dim zag = If(uf IsNot Nothing AndAlso uf.Tables.Contains("Zaglavlja"), uf.Tables("Zaglavlja"), Nothing)
+            If op.Name = "UlazneFakture_Copy_Paste" Then
+                Dim z = If(zag Is Nothing, Nothing, zag.Select("RMZ_ID = " & CInt(ulaz("ZagID"))).FirstOrDefault())
+                If z Is Nothing Then Return New Dictionary(Of String, Object) From {{"", ""}}
+                Dim novi = zag.Rows.Cast(Of DataRow)().Max(Function(x) CInt(x("RMZ_ID"))) + 1
+                Dim n = zag.Rows.Add(z.ItemArray)
+                n("RMZ_ID") = novi
+                Dim sta = uf.Tables(1)
+                For Each st In sta.Select("RMZ_ID = " & CInt(ulaz("ZagID")))
+                    Dim ns = sta.Rows.Add(st.ItemArray)
+                    ns("RMS_ID") = sta.Rows.Cast(Of DataRow)().Max(Function(x) CInt(x("RMS_ID"))) + 1 : ns("RMZ_ID") = novi
+                Next
+                Return New Dictionary(Of String, Object) From {{"", ""}}
+            End If
+            Dim zadnja = If(zag Is Nothing, Nothing, zag.Rows.Cast(Of DataRow)().Where(Function(x) Tekst(x, "RMZ_PARTNER") = Convert.ToString(ulaz("Partner"))).
+                                                   OrderByDescending(Function(x) If(Tekst(x, "RMZ_DATDOK") = "", Date.MinValue, CDate(x("RMZ_DATDOK")))).ThenByDescending(Function(x) CInt(x("RMZ_ID"))).FirstOrDefault())
+            If zadnja IsNot Nothing Then
+                For Each st In uf.Tables(1).Select("RMZ_ID = " & CInt(zadnja("RMZ_ID")), "RMS_ID")
+                    t.Rows.Add(Tekst(st, "SIFRA"), Tekst(st, "NAZIV"), FaktBroj(st, "KOL"))
+                Next
+            End If
+        End SyncLock
+        Dim odgovor As New DataSet("DS")
+        odgovor.Tables.Add(t)
+        Return New Dictionary(Of String, Object) From {{"", odgovor}}
+    End Function
+
+    ''' <summary>
+    ''' The supplier orders' combined print (RMNarudzbeDOB's isZbirno 1): each order's print rows as PrintNarudzbaDOB gives them
+    ''' (Store.vb) for the ids sent (Zags), one row an article with the quantities and values of its lines summed, the first
+    ''' order's header and supplier's values; in the sort sent.
+    ''' </summary>
+    Private Function FaktNarudzbeZbirno(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As DataSet
+        Dim t As DataTable = Nothing
+        For Each id In FaktIdovi(ulaz("Zags"))
+            Dim jedna = CType(Obradi(New Operacija With {.Name = "PrintNarudzbaDOB", .Contract = op.Contract}, New Dictionary(Of String, Object) From {{"FirmaID", firma}, {"ZagID", CInt(id)}, {"xSortirano", Nothing}})(""), DataSet).Tables(0)
+            If t Is Nothing Then t = jedna.Clone()
+            For Each r As DataRow In jedna.Rows
+                Dim isti = t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Tekst(x, "RMS_SIFRA") = Tekst(r, "RMS_SIFRA"))
+                If isti Is Nothing Then t.ImportRow(r) : Continue For
+                For Each c In t.Columns.Cast(Of DataColumn)().Where(Function(x) x.DataType Is GetType(Decimal) AndAlso (x.ColumnName.StartsWith("RMS_ULAZ") OrElse x.ColumnName.StartsWith("RMS_IZLAZ") OrElse x.ColumnName = "RMS_POPUSTV"))
+                    isti(c) = FaktBroj(isti, c.ColumnName) + FaktBroj(r, c.ColumnName)
+                Next
+            Next
+        Next
+        If t Is Nothing Then t = New DataTable("tblRMSta")
+        For Each k In {"RMS_SIFRA", "RMS_ID"}.Where(Function(x) Not t.Columns.Contains(x))
+            t.Columns.Add(k)
+        Next
+        Poredaj(t, ulaz("xSortirano"), Function(k) If(k = "ART_SIFRA", "RMS_SIFRA", k), "RMS_ID")
+        Dim ds As New DataSet("RMIzvjestaji1")
+        ds.Tables.Add(t)
+        Return ds
+    End Function
+
+    ''' <summary>
+    ''' A price list's labels (CloudRMServisi PrintLabele_Cjenovnik, the labels' reports of RMLabeleUpitnaForm): the rows of
+    ''' the chosen articles' labels as PrintReports_Labele gives them (Podforme7.vb), with the article's own columns (ART_),
+    ''' its group's name and category, its country of origin (DRZAVA_PORJEKLA), the price list's description (SKC_OPIS) and
+    ''' the cards of its importer (UV_: ART_UVOZNIK) and producer (PR_: ART_PROIZVID): name, street, ZIP, city, phone, fax,
+    ''' e-mail and web. No document: RMZ_DATDOK, RMS_SERBR, DATUM_TRAJANJA empty.
+    ''' </summary>
+    Private Function FaktLabeleCjenovnika(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As DataSet
+        Dim ds = CType(Podforme7(New Operacija With {.Name = "PrintReports_Labele", .Contract = op.Contract}, firma, ulaz)(""), DataSet)
+        Dim t = ds.Tables(0)
+        Dim kartica = {({"NAZIV", "P_NAZIV"}), ({"ADRESA", "P_ULICA"}), ({"ZIP", "P_ZIP"}), ({"GRAD", "G_GRADIME"}), ({"TEL", "P_TEL"}), ({"FAX", "P_FAX"}), ({"EMAIL", "P_EMAIL"}), ({"WEB", "P_WEB"})}
+        For Each k In {"AGP_NAZIV", "AGP_KATEGORIJA", "DRZAVA_PORJEKLA", "SKC_OPIS", "RMZ_DATDOK", "RMS_SERBR", "DATUM_TRAJANJA"}.Concat(kartica.SelectMany(Function(x) {"UV_" & x(0), "PR_" & x(0)}))
+            If Not t.Columns.Contains(k) Then t.Columns.Add(k).DefaultValue = ""
+        Next
+        SyncLock _lock
+            For Each r As DataRow In t.Rows
+                Dim a = Red(firma, "Artikli", "ART_SIFRA", r("RMS_SIFRA"))
+                If a Is Nothing Then Continue For
+                For Each c In a.Table.Columns.Cast(Of DataColumn)().Where(Function(x) Not t.Columns.Contains(x.ColumnName))
+                    t.Columns.Add(c.ColumnName, c.DataType)
+                Next
+                For Each c In a.Table.Columns.Cast(Of DataColumn)().Where(Function(x) IsDBNull(r(x.ColumnName)) OrElse Tekst(r, x.ColumnName) = "")
+                    r(c.ColumnName) = a(c)
+                Next
+                Dim g = Red(firma, "GrupeArtikala", "AGP_ID", Tekst(a, "ART_GRUPA"))
+                r("AGP_NAZIV") = Tekst(g, "AGP_NAZIV") : r("AGP_KATEGORIJA") = Tekst(g, "AGP_KATEGORIJA") : r("DRZAVA_PORJEKLA") = Tekst(a, "ART_ZEMLJAPORIJEKLA")
+                r("SKC_OPIS") = Tekst(Redovi(Kept(firma, "SkladCijene_Stream", False)).FirstOrDefault(Function(x) Tekst(x, "SKC_SKLADISTE") = Convert.ToString(ulaz("Sklad")) AndAlso Tekst(x, "SKC_SIFRA") = Tekst(a, "ART_SIFRA")), "SKC_OPIS")
+                For Each par In {Tuple.Create("UV_", Tekst(a, "ART_UVOZNIK")), Tuple.Create("PR_", Tekst(a, "ART_PROIZVID"))}
+                    Dim p = Red(firma, "Partneri", "P_SIFRA", par.Item2)
+                    For Each k In kartica
+                        r(par.Item1 & k(0)) = Tekst(p, k(1))
+                    Next
+                Next
+            Next
+        End SyncLock
+        Return ds
+    End Function
+
+    ''' <summary>
+    ''' The FEFO expiry book (KnjigaRokovaFEFO3): each kept line with an expiry (RMS_ROK) with its header's kind, number, day,
+    ''' partner and warehouse (also as SkladID), its article's name and unit, its quantities in and out, STANJE what it leaves
+    ''' (in less out) and its additional text; of the documents dated in the year sent (0 every year).
+    ''' </summary>
+    Private Function FaktKnjigaRokova(firma As String, godina As Integer) As DataSet
+        Dim t As New DataTable("KnjigaRokova")
+        For Each k In {"RMZ_DOK", "RMZ_PARTNER", "RMS_SIFRA", "ART_NAZIV", "ART_JM", "RMS_DODATNIOPIS"}
+            t.Columns.Add(k)
+        Next
+        For Each k In {"RMS_ID", "RMZ_VD", "RMZ_SKLADISTE", "SkladID"}
+            t.Columns.Add(k, GetType(Integer))
+        Next
+        t.Columns.Add("RMZ_DATDOK", GetType(Date)) : t.Columns.Add("RMS_ROK", GetType(Date))
+        For Each k In {"RMS_ULAZ", "RMS_IZLAZ", "STANJE"}
+            t.Columns.Add(k, GetType(Decimal))
+        Next
+        SyncLock _lock
+            For Each l In FaktLinije(firma).Where(Function(x) IsDate(Tekst(x.Item2, "RMS_ROK")) AndAlso (godina = 0 OrElse (Tekst(x.Item1, "RMZ_DATDOK") <> "" AndAlso CDate(x.Item1("RMZ_DATDOK")).Year = godina))).OrderBy(Function(x) CInt(x.Item2("RMS_ID")))
+                Dim z = l.Item1, st = l.Item2
+                Dim a = Red(firma, "Artikli", "ART_SIFRA", st("RMS_SIFRA"))
+                t.Rows.Add(Tekst(z, "RMZ_DOK"), Tekst(z, "RMZ_PARTNER"), Tekst(st, "RMS_SIFRA"), Tekst(a, "ART_NAZIV"), Tekst(a, "ART_JM"), Tekst(st, "RMS_DODATNIOPIS"),
+                           st("RMS_ID"), If(Tekst(z, "RMZ_VD") = "", CObj(DBNull.Value), z("RMZ_VD")), z("RMZ_SKLADISTE"), z("RMZ_SKLADISTE"), If(Tekst(z, "RMZ_DATDOK") = "", CObj(DBNull.Value), z("RMZ_DATDOK")), CDate(st("RMS_ROK")).Date,
+                           FaktBroj(st, "RMS_ULAZ"), FaktBroj(st, "RMS_IZLAZ"), FaktBroj(st, "RMS_ULAZ") - FaktBroj(st, "RMS_IZLAZ"))
+            Next
+        End SyncLock
+        Dim odgovor As New DataSet("KnjigaRokova")
+        odgovor.Tables.Add(t)
+        Return odgovor
+    End Function
+
+    ''' <summary>
+    ''' The delivery manager's list (MenadzerIsporukaForm, PopulateGridManagerIsporukaByte): the kept headers of the year and
+    ''' month sent (Vrsta 0 the invoices, kinds 2x, or of the kind VD sent; 1 the reversals), of the warehouse (Konto, ""
+    ''' every one) and, when an article is sent (Sifra), only those with a line of it; with the partner's name.
+    ''' </summary>
+    Private Function FaktIsporuke(firma As String, ulaz As Dictionary(Of String, Object)) As DataSet
+        Dim reversi = CInt(ulaz("Vrsta")) = 1
+        Dim p = If(reversi, "REZ_", "RMZ_")
+        Dim sifra = Convert.ToString(ulaz("Sifra")), konto = Convert.ToString(ulaz("Konto")), vd = CInt(If(ulaz("VD"), 0))
+        Dim t As DataTable
+        SyncLock _lock
+            Dim ds = Kept(firma, If(reversi, "Reversi", "Robno"), True)
+            Dim zag = If(reversi, If(ds.Tables.Contains("tblRMRevZag"), ds.Tables("tblRMRevZag"), New DataTable("tblRMRevZag")), RobnaTabela(ds, "tblRMZag"))
+            Dim sta = If(reversi, If(ds.Tables.Contains("tblRMRevSta"), ds.Tables("tblRMRevSta"), New DataTable("tblRMRevSta")), RobnaTabela(ds, "tblRMSta"))
+            t = zag.Clone()
+            If Not t.Columns.Contains("PARTNERNAZIV") Then t.Columns.Add("PARTNERNAZIV")
+            For Each z In zag.Rows.Cast(Of DataRow)().Where(Function(x) Tekst(x, p & "DATDOK") <> "" AndAlso CDate(x(p & "DATDOK")).Year = CInt(ulaz("Godina")) AndAlso CDate(x(p & "DATDOK")).Month = CInt(ulaz("Mjesec")) AndAlso
+                                                                (konto = "" OrElse Tekst(x, p & "SKLADISTE") = konto) AndAlso (reversi OrElse If(vd > 0, Tekst(x, "RMZ_VD") = CStr(vd), CInt(FaktBroj(x, "RMZ_VD")) \ 10 = 2)))
+                If sifra <> "" AndAlso Not sta.Rows.Cast(Of DataRow)().Any(Function(x) Tekst(x, p & "ID") = Tekst(z, p & "ID") AndAlso Tekst(x, If(reversi, "RES_SIFRA", "RMS_SIFRA")) = sifra) Then Continue For
+                t.ImportRow(z)
+                t.Rows(t.Rows.Count - 1)("PARTNERNAZIV") = NazivPartnera(firma, Tekst(z, p & "PARTNER"))
+            Next
+        End SyncLock
+        Dim odgovor As New DataSet("Isporuke")
+        odgovor.Tables.Add(t)
+        Return odgovor
     End Function
 
     ''' <summary>A row's amount: 0 when the row, its column or its value is missing.</summary>
