@@ -230,6 +230,68 @@ Partial Public Class Store
                     Next
                 End SyncLock
                 Return Odgovor(op, New Dictionary(Of String, Object) From {{"SMessgae", ""}, {"odgovor", broj}})
+            Case "RM_Lista_Primalaca"
+                ' The recipients the kept goods documents name (RMZ_PRIMALAC), as the units' list of ArtikliPoProizvodjacu shows them.
+                Dim t As New DataTable("Primaoci")
+                t.Columns.Add("OJ_ID") : t.Columns.Add("OJ_NAZIV") : t.Columns.Add("OJ_PLUKASE")
+                For Each sifra In FaktZaglavlja(firma).Select(Function(z) Tekst(z, "RMZ_PRIMALAC")).Where(Function(x) x <> "").Distinct().OrderBy(Function(x) x)
+                    t.Rows.Add(sifra, NazivPartnera(firma, sifra), Tekst(Red(firma, "Partneri", "P_SIFRA", sifra), "P_PLUKASE"))
+                Next
+                Return Odgovor(op, New Dictionary(Of String, Object) From {{"XDT", t}, {"sOdgovor", ""}})
+            Case "NarudzbeDobavljaca_DetaljiZamjenskog"
+                ' A substitute article's sales (Prodaja: IZLAZ of the invoices, kinds 2x) and purchases (Nabava: ULAZ of the
+                ' calculations, 6x) per month (KLJUC year*100+month), and its last purchase's line (ZadnjaNabavka).
+                Dim odgovor As New DataSet("Zamjenski")
+                Dim linije = FaktLinije(firma).Where(Function(l) Tekst(l.Item2, "RMS_SIFRA") = s("Sifra") AndAlso Tekst(l.Item1, "RMZ_DATDOK") <> "").ToList()
+                Dim kljuc = Function(l As Tuple(Of DataRow, DataRow)) CDate(l.Item1("RMZ_DATDOK")).Year * 100 + CDate(l.Item1("RMZ_DATDOK")).Month
+                For Each par In {Tuple.Create("Prodaja", "IZLAZ", 2), Tuple.Create("Nabava", "ULAZ", 6)}
+                    Dim t = odgovor.Tables.Add(par.Item1)
+                    t.Columns.Add("KLJUC", GetType(Integer)) : t.Columns.Add(par.Item2, GetType(Decimal))
+                    For Each g In linije.Where(Function(l) CInt(FaktBroj(l.Item1, "RMZ_VD")) \ 10 = par.Item3).GroupBy(kljuc)
+                        t.Rows.Add(g.Key, g.Sum(Function(l) FaktBroj(l.Item2, "RMS_" & par.Item2)))
+                    Next
+                Next
+                Dim zadnja = odgovor.Tables.Add("ZadnjaNabavka")
+                zadnja.Columns.Add("RMZ_DATDOK", GetType(Date))
+                For Each k In {"RMS_ULAZ", "RMS_FC", "RMS_NC"}
+                    zadnja.Columns.Add(k, GetType(Decimal))
+                Next
+                Dim z = linije.Where(Function(l) CInt(FaktBroj(l.Item1, "RMZ_VD")) \ 10 = 6 AndAlso FaktBroj(l.Item2, "RMS_ULAZ") > 0D).OrderByDescending(Function(l) CDate(l.Item1("RMZ_DATDOK"))).ThenByDescending(Function(l) CInt(l.Item2("RMS_ID"))).FirstOrDefault()
+                If z IsNot Nothing Then zadnja.Rows.Add(z.Item1("RMZ_DATDOK"), FaktBroj(z.Item2, "RMS_ULAZ"), FaktBroj(z.Item2, "RMS_FC"), FaktBroj(z.Item2, "RMS_NC"))
+                Return New Dictionary(Of String, Object) From {{"", odgovor}}
+            Case "PopulateGridStaSerBr_Rokovi"
+                ' The expiry evidence's lines: the header's lines with their article's name and unit, as the serial numbers' (SerijskiBrojevi.vb).
+                Return SerijskiBrojevi(New Operacija With {.Name = "PopulateGridStaSerBr_Lokacija", .Contract = op.Contract, .ReturnType = op.ReturnType}, firma, ulaz)
+            Case "NarudzbeKupaca_ImportDS_Excel_Simple"
+                ' The lines sent as an invoice's are (Podforme.vb); a customer order keeps its quantity and amounts in the RMS_ULAZ columns.
+                Dim prije As Integer
+                SyncLock _lock
+                    prije = NajveciId(Kept(firma, "Robno", True))
+                    Podforme(New Operacija With {.Name = "Fakture_ImportDS_Excel_Simple", .Contract = op.Contract}, firma, ulaz)
+                    For Each st In FaktStavke(firma, CInt(v("uZagID"))).Where(Function(x) CInt(x("RMS_ID")) > prije)
+                        For Each k In {"", "VPV", "POREZV", "MPV"}
+                            st("RMS_ULAZ" & k) = FaktBroj(st, "RMS_IZLAZ" & k) : st("RMS_IZLAZ" & k) = 0D
+                        Next
+                    Next
+                End SyncLock
+                Return New Dictionary(Of String, Object) From {{"", ""}}
+            Case "NarudzbeDobavljaca_ImportDS_Excel_Simple"
+                ' The sheet's columns as NarudzbeDobavForm names them: A the code, B the quantity, C the price (CIJENA, the
+                ' purchase price), D a note; each row a line of the supplier order (quantity in RMS_ULAZ, the order's own).
+                Dim dt = CType(v("DS"), DataSet).Tables(0)
+                SyncLock _lock
+                    Dim ds = Kept(firma, "Robno", True)
+                    Dim t = RobnaTabela(ds, "tblRMSta")
+                    For Each r As DataRow In dt.Rows
+                        Dim kol = CDec(Val(Convert.ToString(r(1)))), nc = If(dt.Columns.Contains("CIJENA"), FaktBroj(r, "CIJENA"), 0D)
+                        Dim n = t.NewRow()
+                        n("RMS_ID") = NajveciId(ds) + 1 : n("RMZ_ID") = CInt(v("uZagID")) : n("RMS_SIFRA") = Convert.ToString(r(0)).Trim()
+                        n("RMS_ULAZ") = kol : n("RMS_FC") = nc : n("RMS_NC") = nc : n("RMS_ULAZNV") = Math.Round(kol * nc, 2)
+                        If dt.Columns.Contains("NAPOMENA") Then n("RMS_DODATNIOPIS") = Tekst(r, "NAPOMENA")
+                        t.Rows.Add(n)
+                    Next
+                End SyncLock
+                Return New Dictionary(Of String, Object) From {{"", ""}}
         End Select
         Return Nothing
     End Function
