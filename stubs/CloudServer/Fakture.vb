@@ -292,6 +292,60 @@ Partial Public Class Store
                     Next
                 End SyncLock
                 Return New Dictionary(Of String, Object) From {{"", ""}}
+            Case "PopulateGridCijelogRobnog"
+                ' The kept goods headers of the year (AdminManagerForm2 reads their ids, days, partners, warehouses, kinds and orders).
+                Dim t As DataTable
+                SyncLock _lock
+                    Dim zag = RobnaTabela(Kept(firma, "Robno", True), "tblRMZag")
+                    t = zag.Clone()
+                    For Each z In zag.Rows.Cast(Of DataRow)().Where(Function(x) Tekst(x, "RMZ_DATDOK") <> "" AndAlso CDate(x("RMZ_DATDOK")).Year = CInt(v("zaGOdinu")))
+                        t.ImportRow(z)
+                    Next
+                End SyncLock
+                Dim odgovor As New DataSet("Grid") : odgovor.Tables.Add(t)
+                Return New Dictionary(Of String, Object) From {{"", odgovor}}
+            Case "Fakture_NoveStavkeWizard"
+                ' A line of quantity 0 (the screen takes the quantities) for each article of the warehouse's price list not yet
+                ' on the invoice whose producer, importer, group, mark, brand or rank is among those checked (quoted lists),
+                ' with samoNjegovi only the articles the buyer's invoices (kinds 2x) already hold.
+                Dim lista = Function(k As String) s(k).Split(","c).Select(Function(x) x.Trim().Trim("'"c)).Where(Function(x) x <> "").ToList()
+                Dim uslovi = {Tuple.Create("ART_PROIZVID", lista("NizProizvodjaca")), Tuple.Create("ART_UVOZNIK", lista("NizUvoznika")), Tuple.Create("ART_GRUPA", lista("NizGrupa")),
+                              Tuple.Create("ART_MARKA", lista("xNizMarke")), Tuple.Create("ART_BREND", lista("xNizBrend")), Tuple.Create("ART_RANG", lista("xNizRang"))}
+                SyncLock _lock
+                    Dim kupovao = FaktLinije(firma).Where(Function(l) Tekst(l.Item1, "RMZ_PARTNER") = s("Kupac") AndAlso CInt(FaktBroj(l.Item1, "RMZ_VD")) \ 10 = 2).Select(Function(l) Tekst(l.Item2, "RMS_SIFRA")).ToList()
+                    Dim vec = FaktStavke(firma, CInt(v("uZag"))).Select(Function(x) Tekst(x, "RMS_SIFRA")).ToList()
+                    For Each c In Redovi(Kept(firma, "SkladCijene_Stream", False)).Where(Function(x) Tekst(x, "SKC_SKLADISTE") = s("Skladiste")).ToList()
+                        Dim a = Red(firma, "Artikli", "ART_SIFRA", c("SKC_SIFRA"))
+                        If a Is Nothing OrElse vec.Contains(Tekst(a, "ART_SIFRA")) OrElse (True.Equals(v("samoNjegovi")) AndAlso Not kupovao.Contains(Tekst(a, "ART_SIFRA"))) OrElse
+                           Not uslovi.Any(Function(u) u.Item2.Contains(Tekst(a, u.Item1))) Then Continue For
+                        FaktNovaStavka(firma, CInt(v("uZag")), s("Skladiste"), Tekst(a, "ART_SIFRA"), 0D)
+                    Next
+                End SyncLock
+                Return New Dictionary(Of String, Object) From {{"", ""}}
+            Case "Fakture_MobilniCitaci"
+                ' A handheld reader's lines (DTStavke: BARKOD, KOL), as a calculation takes them (Podforme5.vb): each barcode's
+                ' article a line of the invoice going out at the warehouse's prices; the barcodes no article has are the answer.
+                Dim nema As New List(Of String)
+                SyncLock _lock
+                    Dim kodovi = Redovi(Kept(firma, "BarKode", False))
+                    For Each r As DataRow In CType(v("DTStavke"), DataTable).Rows
+                        Dim bk = kodovi.FirstOrDefault(Function(x) Tekst(x, "ART_BARKOD") = Tekst(r, "BARKOD"))
+                        If bk Is Nothing Then nema.Add(Tekst(r, "BARKOD")) : Continue For
+                        FaktNovaStavka(firma, CInt(v("ZagID")), s("Skladiste"), Tekst(bk, "ART_SIFRA"), FaktBroj(r, "KOL"))
+                        Dim nova = FaktStavke(firma, CInt(v("ZagID"))).Last()
+                        If nova.Table.Columns.Contains("RMS_UNESENIBARKOD") Then nova("RMS_UNESENIBARKOD") = Tekst(r, "BARKOD")
+                    Next
+                End SyncLock
+                Return Odgovor(op, New Dictionary(Of String, Object) From {{"SMessgae", If(nema.Count = 0, "", "Ne postoje barkodovi:|" & String.Join("|", nema))}, {"odgovor", 0}})
+            Case "Fakture_RazduziHotel"
+                ' What the caller names of the settlement: the buyer's account it sends (RMZ_KONTOPAR) and the invoice's
+                ' discount, which it shows as 0 after (RMZ_FAKPOPUST).
+                SyncLock _lock
+                    For Each z In FaktZaglavlja(firma).Where(Function(x) Tekst(x, "RMZ_ID") = s("FazID"))
+                        z("RMZ_KONTOPAR") = s("KontoPar") : z("RMZ_FAKPOPUST") = 0D
+                    Next
+                End SyncLock
+                Return New Dictionary(Of String, Object) From {{"", ""}}
         End Select
         Return Nothing
     End Function
