@@ -124,6 +124,27 @@ Public Class JobsFaktureOdgovoriTests
         End Using
     End Sub
 
+    ' VP invoices: after an invoice of A1 x 2 (a warehouse with no stock before), a new invoice's line of A1 shows the stock
+    ' the kept documents leave (-2) and the price list's figures in the article's info (CloudRM5 Artikal_ZadnjaNabavka).
+    <Fact>
+    Public Sub InvoiceLineShowsTheStockTheSavedInvoicesLeave()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim fak = Fakture(f)
+            Assert.Equal(0, NovaFaktura(fak))
+            Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID)) > 0))
+            Stavke(fak, {"A1", 2D, 10D})
+            Assert.Equal(0, NovaFaktura(fak))
+            Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 2 AndAlso CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID)) > 0))
+            Klik(fak.btnNovaStavka)
+            JobsDokumenti2Tests.Tekstovi(Sub() Assert.True(JobsDokumenti2Tests.Unesi(fak.txtSifra, "A1")))
+            Assert.True(SacekajDok(Function() fak.lblSkladRaspolozivo.Text = FormatNumber(-2, gK)))
+            Assert.Contains("VPC Cjen.: 10.00", fak.memoInfoArtikla.Text)
+            Klik(fak.btnOtkaziSta)
+            ZatvoriPoruke(Sub() fak.Close())
+        End Using
+    End Sub
+
     ' PRO reversals (ReversiForm): a reversal with A1 x 4 and A2 x 1 printed (btnPrint, ReversiRpt from CloudRMServisi7
     ' PrintRevers): the reversal list shows its number and both lines with their quantities.
     <Fact>
