@@ -249,12 +249,14 @@ Public Class JobsBezMenijaTests
                     Sacekaj(10)
                 Next
                 Dim dn = JobsAlatiTests.Pokreni(Of GKDnevniForm)(f, f.rpGK, f.GKUnosPodataka)
-                Assert.True(SacekajDok(Function() dn.GViewTree.RowCount = 2 AndAlso dn.GView.RowCount = 4))
+                Assert.True(SacekajDok(Function() dn.GViewTree.RowCount = 2))
                 Assert.Equal({"1", "2"}, Enumerable.Range(0, 2).Select(Function(i) CStr(dn.GViewTree.GetRowCellValue(i, dn.collGKM_NALOG))).OrderBy(Function(x) x).ToArray())
-                ' Each order: debit 100 on 2020, credit 100 on 4320.
-                For Each nalog In {"1", "2"}
-                    Dim linije = Enumerable.Range(0, 4).Where(Function(i) CStr(dn.GView.GetRowCellValue(i, dn.colGKM_NALOG)) = nalog).ToList()
-                    Assert.Equal({100D, 100D}, {linije.Sum(Function(i) CDec(dn.GView.GetRowCellValue(i, dn.colGKM_DUGUJE))), linije.Sum(Function(i) CDec(dn.GView.GetRowCellValue(i, dn.colGKM_POTRAZUJE)))})
+                ' Each order, focused in the tree, shows its own two lines: debit 100 on 2020, credit 100 on 4320.
+                For i = 0 To 1
+                    dn.GViewTree.FocusedRowHandle = i
+                    Dim nalog = CStr(dn.GViewTree.GetRowCellValue(i, dn.collGKM_NALOG))
+                    Assert.True(SacekajDok(Function() dn.GView.RowCount = 2 AndAlso Enumerable.Range(0, 2).All(Function(j) CStr(dn.GView.GetRowCellValue(j, dn.colGKM_NALOG)) = nalog)))
+                    Assert.Equal({100D, 100D}, {Enumerable.Range(0, 2).Sum(Function(j) CDec(dn.GView.GetRowCellValue(j, dn.colGKM_DUGUJE))), Enumerable.Range(0, 2).Sum(Function(j) CDec(dn.GView.GetRowCellValue(j, dn.colGKM_POTRAZUJE)))})
                 Next
                 dn.Close()
             End Using

@@ -156,7 +156,7 @@ Public Class JobsLicenca2Tests
                     s.Close()
                     d.Close()
                 End Using
-                Dim linije = classGKDnevni.PopulateGrid("10", "000001", CShort(Now.Year), 0).Rows.Cast(Of DataRow)().Where(Function(r) CStr(r("GKM_VN")) = "10").ToList()
+                Dim linije = classGKDnevni.PopulateGrid("10", "1", CShort(Now.Year), 0).Rows.Cast(Of DataRow)().Where(Function(r) CStr(r("GKM_VN")) = "10").ToList()
                 Assert.Equal({"2020|05", "6110|05"}, linije.Select(Function(r) CStr(r("GKM_KONTO")) & "|" & CStr(r("GKM_GALRANIA"))).OrderBy(Function(x) x).ToArray())
             End Sub)
     End Sub
