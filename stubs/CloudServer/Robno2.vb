@@ -31,7 +31,11 @@ Partial Public Class Store
                  "CD_AzuriranjeJednogArtikla", "CD_AktivacijaArtikla_Cjenovnik", "Inventure_MobilniCitaci", "Prijenosnice_MobilniCitaci",
                  "Prijenosnice_OsvjeziNC", "Sigurica_NC", "UprosjecenjeNC_Uprosjeci", "Prijenosnice_PopulateInventureZaServis",
                  "PomocniDokumenti_PopulateZaCjenovnikServis", "Prijenosnice_PraznjenjePolaznogSkladista", "Prijenosnice_PravljenjeOdKalkulacije",
-                 "Prijenosnice_PravljenjeOdInventure"}.Contains(op.Name) Then Return Nothing
+                 "Prijenosnice_PravljenjeOdInventure", "Kalkulacije_ImportDS_Excel_Simple", "ImportKalkulacija_CloudFaktura", "Kalkulacija_RasporedZavisnihTroskova",
+                 "Nivelacije_ImportExcel", "KonsolidacijaPomocneEvidencije", "PopulateGridPomocneEvidencije", "ArtikalInfo_Datumi_ZaPripremniCjen",
+                 "PomDok_OsvjezavanjeArtikala", "PomDok_RasporedKolicinaSaLagera"}.Contains(op.Name) Then Return Nothing
+        ' The records' list: a seed of its own family is answered as any other read (Store.vb).
+        If op.Name = "PopulateGridPomocneEvidencije" AndAlso Kept(firma, "GridPomocneEvidencije", False) IsNot Nothing Then Return Nothing
         Dim s = Function(o As Object) Convert.ToString(o)
         Dim v = Function(k As String) As Object
                     Dim x As Object = Nothing
@@ -433,6 +437,75 @@ Partial Public Class Store
                     Return Odgovor(op, New Dictionary(Of String, Object) From {{"XDT", t}, {"sOdgovor", ""}})
                 Case "Prijenosnice_PraznjenjePolaznogSkladista", "Prijenosnice_PravljenjeOdKalkulacije", "Prijenosnice_PravljenjeOdInventure"
                     Return Odgovor(op, New Dictionary(Of String, Object) From {{"SMessgae", Prijenos(firma, robno, op.Name.Substring(13), ulaz)}, {"odgovor", 0}})
+                Case "Kalkulacije_ImportDS_Excel_Simple", "ImportKalkulacija_CloudFaktura"
+                    ' The lines of a sheet (RMUpitnaImportExcel: column A the code, B the quantity, C the price, FC of a calculation and
+                    ' NC of another document; the MPC the screen took from the sheet or the price list, POPUST, CARTARIFA) or of an
+                    ' invoice the program exported for a customer (FaktureForm's cloud XML: its lines' sifra, izlaz, vpc less popustpos);
+                    ' an article not kept is named in the answer, the others become lines in.
+                    Dim jednostavan = op.Name.EndsWith("Simple")
+                    Dim t = CType(v("DS"), DataSet).Tables.Cast(Of DataTable)().FirstOrDefault(Function(x) jednostavan OrElse x.Columns.Contains("sifra"))
+                    Dim zagId = CInt(If(v("uZagID"), v("ZagID")))
+                    If zaglavlje(zagId) Is Nothing Then Return gotovo("")
+                    Dim nema As New List(Of String)
+                    For Each r As DataRow In If(t Is Nothing, New DataRow() {}, t.Select())
+                        Dim polje = Function(k As String) If(t.Columns.Contains(k), r(k), DBNull.Value)
+                        Dim sifra = s(If(jednostavan, r(0), polje("sifra"))).Trim()
+                        If sifra = "" Then Continue For
+                        If Red(firma, "Artikli", "ART_SIFRA", sifra) Is Nothing Then nema.Add(sifra) : Continue For
+                        Dim n = NovaStavka(robno, zagId, sifra)
+                        Dim mpc = If(jednostavan AndAlso s(polje("MPC")) <> "", CObj(BrojTeksta(polje("MPC"))), Nothing)
+                        StavkaKalkulacije(firma, n, zaglavlje(zagId), BrojTeksta(If(jednostavan, r(1), polje("izlaz"))), BrojTeksta(If(jednostavan, r(2), polje("vpc"))),
+                                          BrojTeksta(polje(If(jednostavan, "POPUST", "popustpos"))), mpc, CInt(v("VS")))
+                        n("RMS_GARANCIJA") = s(polje(If(jednostavan, "CARTARIFA", "")))
+                    Next
+                    Return gotovo(If(nema.Count = 0, "", "Sljedeći artikli ne postoje u šifrarniku:" & vbCrLf & String.Join(vbCrLf, nema)))
+                Case "Kalkulacija_RasporedZavisnihTroskova"
+                    RasporedZavisnih(firma, robno, CInt(v("ZagID")))
+                    Return gotovo("")
+                Case "Nivelacije_ImportExcel"
+                    ' Each row's code (SIFRA) a levelling line to its new price (CIJENA), as NivelacijaForm counts a line.
+                    Dim z = zaglavlje(v("ZagID"))
+                    If z Is Nothing Then Return gotovo("")
+                    Dim maloprodaja = s(z("RMZ_VD")) = "72"
+                    Dim knjiga = KnjigaSkladista(zag, sta, s(v("Skladiste")), CDate(v("Datum")).Date, CInt(v("ZagID")), If(maloprodaja, "MPV", "VPV"))
+                    For Each r As DataRow In CType(v("DS"), DataSet).Tables(0).Rows
+                        Dim sifra = s(r("SIFRA")).Trim()
+                        Dim b = If(knjiga.ContainsKey(sifra), knjiga(sifra), Tuple.Create(0D, 0D))
+                        StavkaNivelacije(firma, NovaStavka(robno, CInt(v("ZagID")), sifra), s(v("Skladiste")), maloprodaja, BrojTeksta(r("CIJENA")), b.Item1, b.Item2)
+                    Next
+                    Return gotovo("")
+                Case "KonsolidacijaPomocneEvidencije", "PopulateGridPomocneEvidencije"
+                    Return PomocneEvidencije(op, firma, sta, ulaz)
+                Case "ArtikalInfo_Datumi_ZaPripremniCjen"
+                    Return ProdajaIStanje(op, firma, zag, sta, s(v("Sifra")), CDate(v("OdDat")).Date, CDate(v("DoDat")).Date)
+                Case "PomDok_OsvjezavanjeArtikala"
+                    ' The auxiliary documents' lines sent (PS_ID) take the article the screen found for their barcode.
+                    Dim pom = Kept(firma, "PomDok", True).Tables("tblPomSta")
+                    For Each r As DataRow In CType(v("xDT"), DataTable).Rows
+                        Dim l = pom.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) s(x("PS_ID")) = s(r("PS_ID")))
+                        If l Is Nothing Then Continue For
+                        For Each k In {"PS_SIFRA", "ART_NAZIV", "ART_JM", "ART_GRUPA", "AGP_NAZIV"}.Where(Function(x) r.Table.Columns.Contains(x))
+                            l(k) = r(k)
+                        Next
+                    Next
+                    Return Odgovor(op, New Dictionary(Of String, Object) From {{"sMessage", ""}, {"oldID", 0}, {"NewID", 0}})
+                Case "PomDok_RasporedKolicinaSaLagera"
+                    ' The articles the warehouse has in stock today (PomocniDokumentiRasporedPRI), to spread to the others: the stock as
+                    ' RMS_ULAZ, with the article's name, unit, catalogue number, group and till PLU and the warehouse's prices.
+                    Dim t As New DataTable("Lager")
+                    For Each k In {"RMS_SIFRA", "ART_KATBR", "ART_NAZIV", "ART_JM", "AGP_NAZIV", "ART_POS_PLUKASE"}
+                        t.Columns.Add(k)
+                    Next
+                    For Each k In {"RMS_ULAZ", "RMS_NC", "RMS_VPC", "RMS_MPC"}
+                        t.Columns.Add(k, GetType(Decimal))
+                    Next
+                    For Each g In KnjigaSkladista(zag, sta, s(v("Skladiste")), Date.Today, 0, "NV").Where(Function(x) x.Value.Item1 > 0D).OrderBy(Function(x) x.Key)
+                        Dim a = ArtikalRobno(firma, g.Key)
+                        Dim c = cjenovnik.FirstOrDefault(Function(x) s(x("SKC_SKLADISTE")) = s(v("Skladiste")) AndAlso s(x("SKC_SIFRA")) = g.Key)
+                        t.Rows.Add(g.Key, Tekst(a.Item1, "ART_KATBR"), Tekst(a.Item1, "ART_NAZIV"), Tekst(a.Item1, "ART_JM"), a.Item2, Tekst(a.Item1, "ART_POS_PLUKASE"), g.Value.Item1,
+                                   Cijena(c, "SKC_NC"), Cijena(c, "SKC_CIJENABEZ"), Cijena(c, "SKC_CIJENASA"))
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"", Paket(t)}}
             End Select
         End SyncLock
         Return Nothing
@@ -592,8 +665,7 @@ Partial Public Class Store
         Dim skladVPC = Tekst(Red(firma, "Sklad", "SKL_ID", sklad), "SKL_VPC")
         Dim vrijednost = If(Convert.ToString(z("RMZ_VD")) = "82" AndAlso skladVPC <> "1", "MPV", If(skladVPC = "1", "VPV", "NV"))
         Dim iznos = Function(r As DataRow, k As String) If(r Is Nothing OrElse IsDBNull(r(k)), 0D, CDec(r(k)))
-        Dim knjiga = RobneLinije(zag, sta).Where(Function(l) Convert.ToString(l.Item1("RMZ_SKLADISTE")) = sklad AndAlso DanZaglavlja(l.Item1) <= naDan AndAlso CInt(l.Item1("RMZ_ID")) <> zagId).
-                         GroupBy(Function(l) Convert.ToString(l.Item2("RMS_SIFRA"))).ToDictionary(Function(g) g.Key, Function(g) Tuple.Create(g.Sum(Function(l) Kolicina(l.Item2)), g.Sum(Function(l) iznos(l.Item2, "RMS_ULAZ" & vrijednost) - iznos(l.Item2, "RMS_IZLAZ" & vrijednost))))
+        Dim knjiga = KnjigaSkladista(zag, sta, sklad, naDan, zagId, vrijednost)
         Dim svoje = sta.Select("RMZ_ID = " & zagId, "RMS_ID").ToList()
         Dim linije As New List(Of DataRow)
         If spoji Then
@@ -716,11 +788,12 @@ Partial Public Class Store
         Next
     End Sub
 
-    ''' <summary>A line's quantity in at the purchase price, with the price list's selling prices (c) and the article's tariff, and its values in.</summary>
-    Private Sub StavkaUlaza(firma As String, n As DataRow, kolicina As Decimal, nc As Decimal, c As DataRow)
-        Dim cijena = Function(k As String) If(c Is Nothing OrElse IsDBNull(c(k)), 0D, CDec(c(k)))
+    ''' <summary>A line's quantity in at the purchase price, with the price list's selling prices (c; the MPC sent holds, the VPC taken
+    ''' out of it, as a retail calculation counts) and the article's tariff, and its values in.</summary>
+    Private Sub StavkaUlaza(firma As String, n As DataRow, kolicina As Decimal, nc As Decimal, c As DataRow, Optional mpc As Object = Nothing)
         Dim a = ArtikalRobno(firma, n("RMS_SIFRA"))
-        n("RMS_ULAZ") = kolicina : n("RMS_FC") = nc : n("RMS_NC") = nc : n("RMS_VPC") = cijena("SKC_CIJENABEZ") : n("RMS_MPC") = cijena("SKC_CIJENASA")
+        n("RMS_ULAZ") = kolicina : n("RMS_FC") = nc : n("RMS_NC") = nc : n("RMS_VPC") = Cijena(c, "SKC_CIJENABEZ") : n("RMS_MPC") = Cijena(c, "SKC_CIJENASA")
+        If mpc IsNot Nothing Then n("RMS_MPC") = CDec(mpc) : n("RMS_VPC") = Math.Round(CDec(mpc) / (1D + a.Item3 / 100D), 6)
         n("RMS_MARZA") = CDec(n("RMS_VPC")) - nc : n("RMS_POREZ") = CDec(n("RMS_MPC")) - CDec(n("RMS_VPC"))
         n("RMS_TARIFA") = Tekst(a.Item1, "ART_TARIFA") : n("RMS_POREZPOS") = a.Item3
         For Each par In {({"NV", "RMS_NC"}), ({"MARZAV", "RMS_MARZA"}), ({"VPV", "RMS_VPC"}), ({"POREZV", "RMS_POREZ"}), ({"MPV", "RMS_MPC"})}
@@ -795,5 +868,183 @@ Partial Public Class Store
             strane(0)("RMS_OTACID") = strane(1)("RMS_ID") : strane(1)("RMS_OTACID") = strane(0)("RMS_ID")
         Next
     End Sub
+
+    ''' <summary>A kept price's (or any row's) amount, 0 when there is no row or no amount.</summary>
+    Private Shared Function Cijena(r As DataRow, k As String) As Decimal
+        Return If(r Is Nothing OrElse Not r.Table.Columns.Contains(k) OrElse IsDBNull(r(k)), 0D, CDec(r(k)))
+    End Function
+
+    ''' <summary>The book of a warehouse on a day: per code, the stock (in less out) and its value (the lines' values in less out of the
+    ''' kind sent: NV, VPV, MPV) of the kept documents that move stock, the header bez (the document being made) left out.</summary>
+    Private Shared Function KnjigaSkladista(zag As DataTable, sta As DataTable, sklad As String, naDan As Date, bez As Integer, vrijednost As String) As Dictionary(Of String, Tuple(Of Decimal, Decimal))
+        Return RobneLinije(zag, sta).Where(Function(l) Convert.ToString(l.Item1("RMZ_SKLADISTE")) = sklad AndAlso DanZaglavlja(l.Item1) <= naDan AndAlso CInt(l.Item1("RMZ_ID")) <> bez).
+                   GroupBy(Function(l) Convert.ToString(l.Item2("RMS_SIFRA"))).
+                   ToDictionary(Function(g) g.Key, Function(g) Tuple.Create(g.Sum(Function(l) Kolicina(l.Item2)), g.Sum(Function(l) Cijena(l.Item2, "RMS_ULAZ" & vrijednost) - Cijena(l.Item2, "RMS_IZLAZ" & vrijednost))))
+    End Function
+
+    ''' <summary>The rate of the header's currency (RMZ_VALUTA) on its supplier's document day, from the kept rates (KursnaLista), as
+    ''' KalkulacijeForm takes it (classKursnaLista.GetKursNaDatumLINQ); 1 when none is kept.</summary>
+    Private Function Kurs(firma As String, z As DataRow) As Decimal
+        Dim dan = If(Tekst(z, "RMZ_DATDOKPRATECI") = "", DanZaglavlja(z), CDate(z("RMZ_DATDOKPRATECI")).Date)
+        Dim k = Redovi(Kept(firma, "KursnaLista", False)).Where(Function(x) Tekst(x, "KL_VALUTA") = Tekst(z, "RMZ_VALUTA") AndAlso Tekst(x, "KL_DATUMOD") <> "" AndAlso CDate(x("KL_DATUMOD")).Date <= dan).
+                                                          OrderByDescending(Function(x) CDate(x("KL_DATUMOD"))).FirstOrDefault()
+        Return If(Cijena(k, "KL_KURS") = 0D, 1D, Cijena(k, "KL_KURS"))
+    End Function
+
+    ''' <summary>
+    ''' A calculation's line in, as KalkulacijeForm counts it (classRMSta.PreracunKalkSta): the supplier's price FC less its discount
+    ''' (POPUSTPOS %, POPUSTV) at the header's rate is the NC; the warehouse's price list gives the prices, in a retail warehouse
+    ''' (vs 2) the MPC sent holds and the VPC is taken out of it.
+    ''' </summary>
+    Private Sub StavkaKalkulacije(firma As String, n As DataRow, z As DataRow, kolicina As Decimal, fc As Decimal, popust As Decimal, mpc As Object, vs As Integer)
+        Dim c = Redovi(Kept(firma, "SkladCijene_Stream", False)).FirstOrDefault(Function(x) Convert.ToString(x("SKC_SKLADISTE")) = Tekst(z, "RMZ_SKLADISTE") AndAlso Convert.ToString(x("SKC_SIFRA")) = Convert.ToString(n("RMS_SIFRA")))
+        StavkaUlaza(firma, n, kolicina, Math.Round(fc * (1D - popust / 100D) * Kurs(firma, z), 6), c, If(vs = 2, mpc, Nothing))
+        n("RMS_FC") = fc : n("RMS_POPUSTPOS") = popust : n("RMS_POPUSTV") = Math.Round(fc * popust / 100D, 6)
+    End Sub
+
+    ''' <summary>
+    ''' A calculation's dependent costs spread over its lines (Kalkulacija_RasporedZavisnihTroskova), as KalkulacijeForm's
+    ''' PreracunZavisnihTroskova counts a line's share of each kept cost (ZavisniKalkulacije: by value, quantity, volume, mass, customs
+    ''' tariff or excise, its base the costs it names and the net invoice value): the line's net FC at the header's rate plus the
+    ''' costs is its NC (RMS_ZAVISNI_NIV the costs a unit); its prices hold, the margin follows.
+    ''' </summary>
+    Private Sub RasporedZavisnih(firma As String, robno As DataSet, zagId As Integer)
+        Dim zag = RobnaTabela(robno, "tblRMZag").Select("RMZ_ID = " & zagId).FirstOrDefault()
+        If zag Is Nothing Then Return
+        Dim troskovi = ZavisniKalkulacije(firma, zagId, False)
+        troskovi.DefaultView.Sort = "TRO_ID"
+        troskovi = troskovi.DefaultView.ToTable()
+        Dim tecaj = Kurs(firma, zag)
+        Dim zbir = Function(r As DataRow, kolona As String) Convert.ToString(r("TRO_OSNOVICA")).Split(","c).Where(Function(x) Integer.TryParse(x.Trim(), Nothing)).
+                                                        SelectMany(Function(x) troskovi.Select("TRO_ID = " & CInt(x.Trim()))).Sum(Function(x) If(kolona = "", Cijena(x, "ZavIznos"), Cijena(x, "KZ_IZNOS") - If(CInt(x("TRO_CARINA")) = 4, 0D, Cijena(x, "KZ_PDV"))))
+        For Each n In RobnaTabela(robno, "tblRMSta").Select("RMZ_ID = " & zagId, "RMS_ID")
+            Dim a = Red(firma, "Artikli", "ART_SIFRA", n("RMS_SIFRA"))
+            Dim kol = Cijena(n, "RMS_ULAZ"), jedinica = If(Cijena(n, "RMS_ULAZ") = 0D, 1D, Cijena(n, "RMS_ULAZ"))
+            Dim neto = Math.Round(Cijena(n, "RMS_FC") * (1D - Cijena(n, "RMS_POPUSTPOS") / 100D) * tecaj, 6)
+            Dim ct = Red(firma, "CarinskeTarife", "CT_ID", n("RMS_GARANCIJA"))
+            Dim ukupno = 0D
+            For Each r As DataRow In troskovi.Rows
+                Dim osnovica = If(CInt(r("TRO_CARINA")) = 4, Cijena(r, "KZ_OSNOVICA_CARINA"), zbir(r, "KZ") + Cijena(r, "NetoFakturnaKM") - Cijena(r, "RMZ_PDVDA"))
+                Dim neto1 = neto + zbir(r, "")
+                Dim iznos As Decimal
+                Select Case CInt(r("TRO_CARINA"))
+                    Case 0 : iznos = If(osnovica = 0D, 0D, (Cijena(r, "KZ_IZNOS") - Cijena(r, "KZ_PDV")) / osnovica) * neto1
+                    Case 1 : iznos = If(osnovica = 0D, 0D, neto / osnovica) * neto1
+                    Case 2, 3
+                        Dim ukupnoArt = If(CInt(r("TRO_CARINA")) = 2, Cijena(r, "Zapremina"), Cijena(r, "Masa"))
+                        Dim udio = If(ukupnoArt = 0D, 1D, BrojTeksta(Tekst(a, If(CInt(r("TRO_CARINA")) = 2, "ART_ZAPREMINA", "ART_MASABRUTO"))) * kol / ukupnoArt)
+                        iznos = (Cijena(r, "KZ_IZNOS") - Cijena(r, "KZ_PDV") + zbir(r, "")) * udio / jedinica
+                    Case 4
+                        Dim faktor = If(Cijena(zag, "RMZ_FAKIZNOS") = 0D, 1D, osnovica / Cijena(zag, "RMZ_FAKIZNOS"))
+                        iznos = If(ct Is Nothing, 0D, If({0, 2}.Contains(CInt(Cijena(ct, "CT_NACIN"))), Cijena(ct, "CT_STOPA") * neto1 / 100D * faktor, jedinica * Cijena(ct, "CT_STOPA")))
+                    Case Else : iznos = BrojTeksta(Tekst(a, "ART_TROSARINA"))
+                End Select
+                r("ZavIznos") = Math.Round(iznos, 6)
+                ukupno += Math.Round(iznos, 6)
+            Next
+            n("RMS_ZAVISNI_NIV") = ukupno : n("RMS_NC") = neto + ukupno : n("RMS_MARZA") = Cijena(n, "RMS_VPC") - CDec(n("RMS_NC"))
+            n("RMS_ULAZNV") = Math.Round(kol * CDec(n("RMS_NC")), 2) : n("RMS_ULAZMARZAV") = Math.Round(kol * CDec(n("RMS_MARZA")), 2)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' A levelling's line to a new price, as NivelacijaForm counts it (PreracunStavki, SnimiStavku): the book stock and value of the
+    ''' day (RMS_ZAVISNI_NIV, RMS_POS_UDIOZAVODA) and their price (RMS_FC, the old price RMS_POS_DOKTOR; the new one without stock),
+    ''' the new MPC (retail, the VPC taken out of it) or VPC (the MPC with the tax), and the levelling, the new price times the
+    ''' stock less the book value, with its tax (RMS_ULAZPOREZV) and margin (RMS_ULAZMARZAV, RMS_ULAZVPV) as RMS_ULAZMPV.
+    ''' </summary>
+    Private Sub StavkaNivelacije(firma As String, n As DataRow, sklad As String, maloprodaja As Boolean, nova As Decimal, stanje As Decimal, saldo As Decimal)
+        Dim a = ArtikalRobno(firma, n("RMS_SIFRA"))
+        Dim c = Redovi(Kept(firma, "SkladCijene_Stream", False)).FirstOrDefault(Function(x) Convert.ToString(x("SKC_SKLADISTE")) = sklad AndAlso Convert.ToString(x("SKC_SIFRA")) = Convert.ToString(n("RMS_SIFRA")))
+        Dim p = a.Item3
+        Dim porez = If(maloprodaja, nova * p / (p + 100D), nova * p / 100D)
+        Dim knjigCijena = If(stanje = 0D, nova, Math.Round(saldo / stanje, 2))
+        Dim nivelacija = If(stanje = 0D, -saldo, Math.Round(nova * stanje - saldo, 2))
+        Dim porezNivelacije = Math.Round(If(maloprodaja, nivelacija * p / (p + 100D), nivelacija * p / 100D), 2)
+        n("RMS_FC") = knjigCijena : n("RMS_ZAVISNI_NIV") = stanje : n("RMS_POS_UDIOZAVODA") = saldo : n("RMS_POS_DOKTOR") = knjigCijena.ToString(Globalization.CultureInfo.InvariantCulture)
+        n("RMS_NC") = Cijena(c, "SKC_NC") : n("RMS_VPC") = If(maloprodaja, nova - porez, nova) : n("RMS_MPC") = If(maloprodaja, nova, Math.Round(nova + porez, 2))
+        n("RMS_MARZA") = CDec(n("RMS_VPC")) - CDec(n("RMS_NC")) : n("RMS_TARIFA") = Tekst(a.Item1, "ART_TARIFA") : n("RMS_POREZPOS") = p : n("RMS_POREZ") = porez
+        n("RMS_ULAZMPV") = nivelacija : n("RMS_ULAZPOREZV") = porezNivelacije
+        n("RMS_ULAZMARZAV") = If(maloprodaja, nivelacija - porezNivelacije, nivelacija) : n("RMS_ULAZVPV") = n("RMS_ULAZMARZAV")
+    End Sub
+
+    ''' <summary>
+    ''' The auxiliary records of the goods documents (family SerBr, kept by SerijskiBrojevi.vb; SB_TIP 0 serial numbers, 1 batches, 2
+    ''' customs declarations, 3 expiry dates). KonsolidacijaPomocneEvidencije (ProvjeraPomEvidencijeForm): per code of the
+    ''' document's lines, its quantity in and out and those of each kind's records of its lines (SB_, LOK_, UCD_, ROK_ULAZ/IZLAZ),
+    ''' each kind _OK when its records cover the lines' quantities. PopulateGridPomocneEvidencije (PomocneEvidencijeForm): the
+    ''' records of the kind with the number and of the article sent (either empty: any), with the article's name.
+    ''' </summary>
+    Private Function PomocneEvidencije(op As Operacija, firma As String, sta As DataTable, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        Dim cuvano = Kept(firma, "SerBr", False)
+        Dim zapisi = If(cuvano Is Nothing OrElse cuvano.Tables.Count = 0, New List(Of DataRow), cuvano.Tables(0).Rows.Cast(Of DataRow)().ToList())
+        If op.Name = "PopulateGridPomocneEvidencije" Then
+            Dim t = If(cuvano Is Nothing OrElse cuvano.Tables.Count = 0, New DataTable(), cuvano.Tables(0).Clone())
+            t.TableName = "Evidencije"
+            If Not t.Columns.Contains("ART_NAZIV") Then t.Columns.Add("ART_NAZIV")
+            Dim uslov = Function(k As String, r As DataRow, kolona As String) Convert.ToString(ulaz(k)).Trim() = "" OrElse Tekst(r, kolona) = Convert.ToString(ulaz(k)).Trim()
+            For Each r In zapisi.Where(Function(x) Tekst(x, "SB_TIP") = Convert.ToString(ulaz("TipEvidencije")) AndAlso uslov("SerBr", x, "SB_SERBR") AndAlso uslov("Sifra", x, "SB_SIFRA"))
+                t.ImportRow(r)
+                t.Rows(t.Rows.Count - 1)("ART_NAZIV") = Tekst(Red(firma, "Artikli", "ART_SIFRA", Tekst(r, "SB_SIFRA")), "ART_NAZIV")
+            Next
+            Return Odgovor(op, New Dictionary(Of String, Object) From {{"XDT", t}, {"sOdgovor", ""}})
+        End If
+        Dim linije = sta.Select("RMZ_ID = " & CInt(ulaz("ZagID")), "RMS_ID").ToList()
+        Dim kon As New DataTable("Konsolidacija")
+        For Each c In {"RMS_SIFRA", "ART_NAZIV", "ART_JM"}
+            kon.Columns.Add(c)
+        Next
+        Dim vrste = {"SB", "LOK", "UCD", "ROK"}
+        For Each c In {"RMS"}.Concat(vrste)
+            kon.Columns.Add(c & "_ULAZ", GetType(Decimal)) : kon.Columns.Add(c & "_IZLAZ", GetType(Decimal))
+        Next
+        For Each c In vrste
+            kon.Columns.Add(c & "_OK", GetType(Boolean))
+        Next
+        For Each g In linije.GroupBy(Function(x) Convert.ToString(x("RMS_SIFRA")))
+            Dim a = Red(firma, "Artikli", "ART_SIFRA", g.Key)
+            Dim novi = kon.Rows.Add(g.Key, Tekst(a, "ART_NAZIV"), Tekst(a, "ART_JM"), g.Sum(Function(x) Cijena(x, "RMS_ULAZ")), g.Sum(Function(x) Cijena(x, "RMS_IZLAZ")))
+            Dim ids = g.Select(Function(x) Convert.ToString(x("RMS_ID"))).ToList()
+            For i = 0 To vrste.Length - 1
+                Dim tip = CStr(i)
+                Dim svoji = zapisi.Where(Function(x) Tekst(x, "SB_TIP") = tip AndAlso Tekst(x, "SB_ZAGID") = Convert.ToString(ulaz("ZagID")) AndAlso ids.Contains(Tekst(x, "SB_STAID"))).ToList()
+                novi(vrste(i) & "_ULAZ") = svoji.Sum(Function(x) BrojTeksta(Tekst(x, "SB_ULAZ")))
+                novi(vrste(i) & "_IZLAZ") = svoji.Sum(Function(x) BrojTeksta(Tekst(x, "SB_IZLAZ")))
+                novi(vrste(i) & "_OK") = CDec(novi(vrste(i) & "_ULAZ")) = CDec(novi("RMS_ULAZ")) AndAlso CDec(novi(vrste(i) & "_IZLAZ")) = CDec(novi("RMS_IZLAZ"))
+            Next
+        Next
+        Return New Dictionary(Of String, Object) From {{"", Paket(kon)}}
+    End Function
+
+    ''' <summary>
+    ''' An article's sales and stock per warehouse over the period (ArtikalInfo_Datumi_ZaPripremniCjen; CjenDobavBeldeliaForm's
+    ''' article info): each warehouse with its lines, its name, the stock before the period (POC) and at its end (STANJE, also
+    ''' RASPOLOZIVO: no reservations are kept), out (IZLAZ) and invoiced (PRODAJA) in it, in and out today and the price list's
+    ''' MPC; the answer's message the lowest NC of its calculations' lines in the period and their day ("price#date").
+    ''' </summary>
+    Private Function ProdajaIStanje(op As Operacija, firma As String, zag As DataTable, sta As DataTable, sifra As String, od As Date, doDan As Date) As Dictionary(Of String, Object)
+        Dim t As New DataTable("ArtikalInfo")
+        For Each k In {"SKLADISTE", "SKLADISTENAZIV", "ART_SIFRA"}
+            t.Columns.Add(k)
+        Next
+        For Each k In {"RASPOLOZIVO", "POC", "STANJE", "IZLAZ", "PRODAJA", "DNEVNIULAZ", "REZERVACIJA", "DNEVNIIZLAZ", "MPC"}
+            t.Columns.Add(k, GetType(Decimal))
+        Next
+        Dim linije = RobneLinije(zag, sta).Where(Function(l) Convert.ToString(l.Item2("RMS_SIFRA")) = sifra).ToList()
+        For Each g In linije.GroupBy(Function(l) Convert.ToString(l.Item1("RMZ_SKLADISTE"))).OrderBy(Function(x) x.Key)
+            Dim zbir = Function(uslov As Func(Of Tuple(Of DataRow, DataRow), Boolean), k As String) g.Where(uslov).Sum(Function(l) If(k = "", Kolicina(l.Item2), Cijena(l.Item2, k)))
+            Dim stanje = zbir(Function(l) DanZaglavlja(l.Item1) <= doDan, "")
+            Dim uPeriodu = Function(l As Tuple(Of DataRow, DataRow)) DanZaglavlja(l.Item1) >= od AndAlso DanZaglavlja(l.Item1) <= doDan
+            Dim danas = Function(l As Tuple(Of DataRow, DataRow)) DanZaglavlja(l.Item1) = Date.Today
+            Dim skladiste = g.Key
+            Dim c = Redovi(Kept(firma, "SkladCijene_Stream", False)).FirstOrDefault(Function(x) Convert.ToString(x("SKC_SKLADISTE")) = skladiste AndAlso Convert.ToString(x("SKC_SIFRA")) = sifra)
+            t.Rows.Add(g.Key, Tekst(Red(firma, "Sklad", "SKL_ID", g.Key), "SKL_NAZIV"), sifra, stanje, zbir(Function(l) DanZaglavlja(l.Item1) < od, ""), stanje, zbir(uPeriodu, "RMS_IZLAZ"),
+                       zbir(Function(l) uPeriodu(l) AndAlso Convert.ToString(l.Item1("RMZ_VD")).StartsWith("2"), "RMS_IZLAZ"), zbir(danas, "RMS_ULAZ"), DBNull.Value, zbir(danas, "RMS_IZLAZ"), Cijena(c, "SKC_CIJENASA"))
+        Next
+        Dim najniza = linije.Where(Function(l) Convert.ToString(l.Item1("RMZ_VD")).StartsWith("6") AndAlso DanZaglavlja(l.Item1) >= od AndAlso DanZaglavlja(l.Item1) <= doDan AndAlso Cijena(l.Item2, "RMS_NC") > 0D).
+                             OrderBy(Function(l) Cijena(l.Item2, "RMS_NC")).FirstOrDefault()
+        Dim poruka = If(najniza Is Nothing, "", Cijena(najniza.Item2, "RMS_NC").ToString() & "#" & DanZaglavlja(najniza.Item1).ToShortDateString())
+        Return Odgovor(op, New Dictionary(Of String, Object) From {{"XDT", t}, {"sOdgovor", poruka}})
+    End Function
 
 End Class
