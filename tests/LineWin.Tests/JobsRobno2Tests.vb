@@ -6,8 +6,11 @@ Imports LineWin
 
 ' The retail page's goods jobs whose answers the stand-in cloud server now works out from the kept documents (Robno2.vb):
 ' the store receives its goods through the program's own retail calculation (JobsInventureTests' seed and calculation),
-' then an inventory is counted and printed through its screen, and a second calculation of the same supplier's invoice
-' is refused. The licence flag GL_ROBNO is set by the tests (the stand-in licence server refuses).
+' then an inventory is counted and printed through its screen, a second calculation of the same supplier's invoice is
+' refused, more lines come into the calculation from a sheet and from a customer's exported invoice, a levelling is made
+' from a sheet, the calculation's serial numbers are checked and listed, the supplier price lists' screen shows an
+' article's stock, and the store's stock is spread to another warehouse. The licence flag GL_ROBNO is set by the tests
+' (the stand-in licence server refuses).
 Public Class JobsRobno2Tests
     Implements IDisposable
 
@@ -22,6 +25,7 @@ Public Class JobsRobno2Tests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        JobsHotelTests.SacekajUcitavanja()
         server.Stop()
         GL_ROBNO = 0
     End Sub
@@ -109,6 +113,204 @@ Public Class JobsRobno2Tests
             Assert.Equal(0, ZatvoriPoruke(Sub() Klik(k.btnSnimiZag)))
             Assert.True(SacekajDok(Function() k.GVZag.RowCount = 2))
             ZatvoriPoruke(Sub() k.Close())
+        End Using
+    End Sub
+
+    ' The retail calculation after JobsInventureTests' (A1 10, A2 20 in store 2), opened on its screen with its two lines.
+    Private Shared Function Kalkulacija(ByVal f As MainForm) As KalkulacijeForm
+        JobsInventureTests.Kalkulacija(f)
+        Dim k = Otvori(Of KalkulacijeForm)(f, f.rpMP, f.btnMPKalkulacije)
+        JobsInventureTests.Ucitana(k)
+        Assert.True(SacekajDok(Function() k.GVZag.RowCount = 1 AndAlso k.GVSta.RowCount = 2))
+        Return k
+    End Function
+
+    ' The sheet's columns and rows put into the Excel import's dialog (RMUpitnaImportExcel) and saved; gives the messages shown.
+    Private Shared Function Uvezi(ByVal otvori As Action, ByVal kolone As String(), ByVal ParamArray redovi As Object()()) As Integer
+        Return JobsStalna3Tests.Dijalog(Of RMUpitnaImportExcel)(otvori,
+                                                              Sub(u)
+                                                                  Dim t As New DataTable("List")
+                                                                  For i = 0 To kolone.Length - 1
+                                                                      t.Columns.Add(kolone(i), redovi(0)(i).GetType())
+                                                                  Next
+                                                                  For Each r In redovi
+                                                                      t.Rows.Add(r)
+                                                                  Next
+                                                                  Dim sheet = u.RennovelExcel.Document.Worksheets.ActiveWorksheet
+                                                                  sheet.Import(t, True, 0, 0)
+                                                                  sheet.Selection = sheet.GetDataRange()
+                                                                  Klik(u.btnSnimi)
+                                                              End Sub)
+    End Function
+
+    ' A line of the screen's grid found by its code and quantity in: the values of the fields asked.
+    Private Shared Function Linija(ByVal gv As DevExpress.XtraGrid.Views.Grid.GridView, ByVal sifra As String, ByVal ulaz As Decimal, ByVal ParamArray polja As String()) As Decimal()
+        Dim i = Enumerable.Range(0, gv.RowCount).Single(Function(x) CStr(gv.GetRowCellValue(x, "RMS_SIFRA")) = sifra AndAlso CDec(gv.GetRowCellValue(x, "RMS_ULAZ")) = ulaz)
+        Return polja.Select(Function(p) Math.Round(CDec(gv.GetRowCellValue(i, p)), 4)).ToArray()
+    End Function
+
+    ' btnMPKalkulacije, Import Excel (code, quantity, price, discount): A2 4 at 0.50 less 10 % comes as a line in at the NC
+    ' 0.45, the store's MPC 1.00 kept and its VPC taken out of it (17 % tax).
+    <Fact>
+    Public Sub CalculationTakesASheetsLinesAtTheSuppliersPriceLessItsDiscount()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim k = Kalkulacija(f)
+            Assert.Equal(0, Uvezi(Sub() JobsStalnaTests.KlikStavke(k.btnImportExcel), {"Sifra", "Kolicina", "Cijena", "POPUST"}, {"A2", 4D, 0.5D, 10D}))
+            Assert.True(SacekajDok(Function() k.GVSta.RowCount = 3))
+            Assert.Equal({0.5D, 10D, 0.45D, 1D, 0.8547D, 1.8D}, Linija(k.GVSta, "A2", 4D, "RMS_FC", "RMS_POPUSTPOS", "RMS_NC", "RMS_MPC", "RMS_VPC", "RMS_ULAZNV"))
+            ZatvoriPoruke(Sub() k.Close())
+        End Using
+    End Sub
+
+    ' btnMPKalkulacije, Import Cloud XML: an invoice as a supplier's LineWin exports it for its customer (FaktureForm's cloud
+    ' XML: the header and its lines' code, quantity out, VPC and discount) gives the calculation a line in of A1 6 at the
+    ' invoice's VPC less its discount, 0.80 less 25 %.
+    <Fact>
+    Public Sub CalculationTakesTheLinesOfACustomersExportedInvoice()
+        Dim fajl = Path.Combine(Path.GetTempPath(), "Faktura_" & Guid.NewGuid().ToString("N") & ".xml")
+        Dim ds As New DataSet("Faktura")
+        Dim z = ds.Tables.Add("tblRMZag")
+        For Each c In {"zagid", "datumdokumenta", "vrstadokumenta", "kupac", "brojdokumenta"}
+            z.Columns.Add(c)
+        Next
+        z.Rows.Add("7", Today.ToString("yyyy-MM-dd"), "21", "K1", "F-7")
+        Dim st = ds.Tables.Add("tblRMSta")
+        For Each c In {"sifra", "izlaz", "vpc", "mpc", "tarifa", "popustpos", "dodatniopis", "zagid"}
+            st.Columns.Add(c)
+        Next
+        st.Rows.Add("A1", "6", "0.8", "1.1", "E", "25", "ExportCloud", "7")
+        ds.WriteXml(fajl, XmlWriteMode.IgnoreSchema)
+        Try
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim k = Kalkulacija(f)
+                JobsStalnaTests.KlikStavke(k.btnImportCloudXML)
+                Dim d = Application.OpenForms.OfType(Of KalkImportTekDok)().Single()
+                d.txtDatoteka.Text = fajl
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(d.btnPrihvati)))
+                Assert.True(SacekajDok(Function() k.GVSta.RowCount = 3))
+                Assert.Equal({0.8D, 25D, 0.6D, 2D}, Linija(k.GVSta, "A1", 6D, "RMS_FC", "RMS_POPUSTPOS", "RMS_NC", "RMS_MPC"))
+                ZatvoriPoruke(Sub() k.Close())
+            End Using
+        Finally
+            File.Delete(fajl)
+        End Try
+    End Sub
+
+    ' btnMPNivelacija: a new levelling of store 2 (its dialog: the header only), then Import Excel (SIFRA, CIJENA) A1 at 2.50:
+    ' its line counts the book of the day, 10 at 2.00 (20.00), to the new MPC, a levelling of 5.00, its tax 0.73.
+    <Fact>
+    Public Sub LevellingFromASheetCountsEachNewPriceAgainstTheBook()
+        Using f As New MainForm
+            Dim h = f.Handle
+            JobsInventureTests.Kalkulacija(f)
+            Dim n = Otvori(Of NivelacijaForm)(f, f.rpMP, f.btnMPNivelacija)
+            JobsInventureTests.Ucitana(n)
+            Assert.True(SacekajDok(Function() n.GCZag.DataSource IsNot Nothing))
+            Dim napravljen = False
+            Using t As New Timer With {.Interval = 100}
+                AddHandler t.Tick, Sub()
+                                       Dim d = Application.OpenForms.OfType(Of NivelacijaServisiForm)().FirstOrDefault()
+                                       If d Is Nothing OrElse napravljen Then Exit Sub
+                                       napravljen = True
+                                       d.cboVrsta.SelectedIndex = 0
+                                       Klik(d.btnKreiraj)
+                                   End Sub
+                t.Start()
+                Klik(n.btnNovoZaglavlje)
+                t.Stop()
+            End Using
+            Assert.True(SacekajDok(Function() n.GVZag.RowCount = 1))
+            Assert.Equal(0, Uvezi(Sub() JobsStalnaTests.KlikStavke(n.btnImportExcel), {"SIFRA", "CIJENA"}, {"A1", 2.5D}))
+            Assert.True(SacekajDok(Function() n.GVSta.RowCount = 1))
+            Assert.Equal({2D, 2.5D, 5D, 0.73D}, {"RMS_FC", "RMS_MPC", "RMS_ULAZMPV", "RMS_ULAZPOREZV"}.Select(Function(p) Math.Round(CDec(n.GVSta.GetRowCellValue(0, p)), 2)).ToArray())
+            Assert.Equal(2D, Decimal.Parse(CStr(n.GVSta.GetRowCellValue(0, "RMS_POS_DOKTOR")), Globalization.CultureInfo.InvariantCulture))
+            ZatvoriPoruke(Sub() n.Close())
+        End Using
+    End Sub
+
+    ' The calculation's serial numbers (SN-1 for the whole 10 of A1, kept as its serial numbers' screen keeps them): its
+    ' menu "check the auxiliary records" shows A1's 10 in covered by them and A2's 20 not; AL "Evidencije" finds SN-1 on A1.
+    <Fact>
+    Public Sub CalculationsSerialNumbersAreCheckedAgainstItsLinesAndFound()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim k = Kalkulacija(f)
+            Dim a1 = k.GVSta.LocateByValue(0, k.colRMS_SIFRA, "A1")
+            Dim t As New DataTable("SerBr")
+            For Each c In {"SB_ID", "SB_STAID", "SB_SIFRA", "SB_SERBR", "SB_SKLAD", "SB_DOK", "SB_DATDOK", "SB_ULAZ", "SB_IZLAZ", "SB_GARANCIJAMJESECI", "SB_CT", "SB_ROK", "SB_VD", "SB_ZAGID", "SB_TIP"}
+                t.Columns.Add(c, If(c = "SB_ULAZ" OrElse c = "SB_IZLAZ", GetType(Decimal), If(c = "SB_DATDOK" OrElse c = "SB_ROK", GetType(Date), GetType(String))))
+            Next
+            Dim zag = CStr(k.GVZag.GetFocusedRowCellValue(k.colRMZ_ID))
+            t.Rows.Add("-1", CStr(k.GVSta.GetRowCellValue(a1, "RMS_ID")), "A1", "SN-1", "2", "1", Today, 10D, 0D, "12", "", DBNull.Value, "62", zag, "0")
+            Assert.Equal("", classRMSta.SerijskiSnimi_DT_ZagID(zag, t, 0))
+            k.cm_ProvjeraPomocneEvidencije.PerformClick()
+            Dim p = f.MdiChildren.OfType(Of ProvjeraPomEvidencijeForm)().Single()
+            JobsInventureTests.Ucitana(p)
+            Dim provjera = CType(p.GCC.DataSource, DataTable)
+            Assert.Equal({"A1 10 10 True", "A2 20 0 False"}, provjera.Rows.Cast(Of DataRow)().Select(Function(r) r("RMS_SIFRA") & " " & CDec(r("RMS_ULAZ")).ToString("0") & " " & CDec(r("SB_ULAZ")).ToString("0") & " " & CStr(r("SB_OK"))).OrderBy(Function(x) x))
+            p.Close()
+            Dim e = Otvori(Of PomocneEvidencijeForm)(f, f.rpALATI, f.ALEvidencije)
+            e.txtSerBr.Text = "SN-1"
+            Klik(e.btnPrikazi)
+            Dim nadjeno = CType(e.GControl.DataSource, DataTable)
+            Assert.Equal({"A1 Mlijeko SN-1"}, nadjeno.Rows.Cast(Of DataRow)().Select(Function(r) r("SB_SIFRA") & " " & r("ART_NAZIV") & " " & r("SB_SERBR")))
+            e.Close()
+            ZatvoriPoruke(Sub() k.Close())
+        End Using
+    End Sub
+
+    ' AL "cijene dobavljaca" on our price list of store 2 (the firm's setting): A1's info shows store 2's stock 10 after the
+    ' calculation and its lowest purchase price, 1.20 of today.
+    <Fact>
+    Public Sub SupplierPriceListsShowAnArticlesStockAndLowestPurchasePrice()
+        Dim kljuc = FirmaSettingsEnum.CD_.ToString & "LokalniCjenovnik"
+        FirmaSettings.Add(New classFirmaSettings With {.Naziv = kljuc, .Value1 = "2", .Value2 = "", .uBazi = 0}, kljuc)
+        Try
+            Using f As New MainForm
+                Dim h = f.Handle
+                JobsInventureTests.Kalkulacija(f)
+                Dim d = JobsAlatiTests.Pokreni(Of CjenDobavBeldeliaForm)(f, f.rpALATI, f.ALCjeneDobavljaca)
+                Assert.True(SacekajDok(Function() d.gvCijene.RowCount = 2))
+                d.gvCijene.FocusedRowHandle = d.gvCijene.LocateByValue(0, d.colSKC_SIFRA, "A2")
+                d.gvCijene.FocusedRowHandle = d.gvCijene.LocateByValue(0, d.colSKC_SIFRA, "A1")
+                Dim info = Function() TryCast(d.GCArtikalInfo.DataSource, DataTable)
+                Assert.True(SacekajDok(Function() info() IsNot Nothing AndAlso info().Rows.Count = 1 AndAlso CStr(info().Rows(0)("ART_SIFRA")) = "A1"))
+                Assert.Equal("2 Prodavnica 1 10", info().Rows(0)("SKLADISTE") & " " & info().Rows(0)("SKLADISTENAZIV") & " " & CDec(info().Rows(0)("STANJE")).ToString("0"))
+                Assert.True(SacekajDok(Function() d.lblNajnizaNC.Text.Contains(FormatDateTime(Today, DateFormat.ShortDate))))
+                Assert.Contains(FMDec(1.2D, gNC).ToString(), d.lblNajnizaNC.Text)
+                d.Close()
+            End Using
+        Finally
+            FirmaSettings.Remove(kljuc)
+        End Try
+    End Sub
+
+    ' btnMPPomDok, the stock's spread (PomocniDokumentiRasporedPRI) from store 2: its stock A1 10 and A2 20; 4 of A1 to
+    ' warehouse 1 saved makes the transfer, after which the store's stock shows A1 6.
+    <Fact>
+    Public Sub StoresStockIsSpreadToAnotherWarehouse()
+        Using f As New MainForm
+            Dim h = f.Handle
+            JobsInventureTests.Kalkulacija(f)
+            Dim p = Otvori(Of PomocniDokumentiForm)(f, f.rpMP, f.btnMPPomDok)
+            JobsNarudzbeTests.Ucitana(p)
+            JobsStalnaTests.KlikStavke(p.btnServisRaspodjeleLagera)
+            Dim r = f.MdiChildren.OfType(Of PomocniDokumentiRasporedPRI)().Single()
+            JobsInventureTests.Ucitana(r)
+            Dim lager = Function() Enumerable.Range(0, r.GVSta.RowCount).Select(Function(i) r.GVSta.GetRowCellValue(i, "RMS_SIFRA") & " " & CDec(r.GVSta.GetRowCellValue(i, "RMS_ULAZ")).ToString("0")).ToArray()
+            r.LookUpSkladista.EditValue = 2S
+            Assert.Equal({"A1 10", "A2 20"}, lager())
+            Assert.True(SacekajDok(Function() r.gvArtikalInfo.RowCount = 1))
+            r.gvArtikalInfo.FocusedRowHandle = 0
+            r.gvArtikalInfo.SetRowCellValue(0, r.colPRENOS, 4D)
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(r.btnSnimi)))
+            r.LookUpSkladista.EditValue = 1S
+            r.LookUpSkladista.EditValue = 2S
+            Assert.Equal({"A1 6", "A2 20"}, lager())
+            r.Close()
+            ZatvoriPoruke(Sub() p.Close())
         End Using
     End Sub
 
