@@ -18,10 +18,27 @@ Public Class JobsRobno2Tests
 
     Public Sub New()
         Prijavi()
-        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, JobsInventureTests.Podaci(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        ' JobsInventureTests' seed, with a cost kind (transport, by value) and the goods account its dialog books it to.
+        Dim folder = JobsInventureTests.Podaci()
+        Dim pisi = Sub(porodica As String, tabela As String, kolone As String(), redovi As Object()())
+                       Dim ds As New DataSet(porodica)
+                       Dim t = ds.Tables.Add(tabela)
+                       For Each k In kolone
+                           t.Columns.Add(k)
+                       Next
+                       For Each r In redovi
+                           t.Rows.Add(r)
+                       Next
+                       ds.WriteXml(Path.Combine(folder, porodica & ".xml"), XmlWriteMode.IgnoreSchema)
+                   End Sub
+        pisi("Konta", "tblKonta", {"K_KONTO", "K_OPISKONTA", "K_TIPKONTA", "K_Aktivno"},
+             {New Object() {"4320", "Dobavljaci u zemlji", "153", 1}, New Object() {"2700", "Ulazni PDV", "0", 1}, New Object() {"1310", "Roba u skladistu", "0", 1}})
+        pisi("Troskovi", "tblTroskovi", {"TRO_ID", "TRO_NAZIV", "TRO_AKTIVNO", "TRO_CARINA", "TRO_KONTOROBA", "TRO_OSNOVICA"}, {New Object() {1, "Prevoz", 1, 0, "1310", ""}})
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, folder, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
         server.Start()
         GL_ROBNO = 1
         JobsInventureTests.Ucitaj()
+        classTroskovi.QueueTroskovi(1)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -311,6 +328,47 @@ Public Class JobsRobno2Tests
             Assert.Equal({"A1 6", "A2 20"}, lager())
             r.Close()
             ZatvoriPoruke(Sub() p.Close())
+        End Using
+    End Sub
+
+    ' btnMPKalkulacije: the calculation (net invoice value 29.25) changed to carry transport 2.925 (no VAT, from D1) and
+    ' saved, then its service "spread the dependent costs": each line's NC takes its 10 % share, A1 1.20 -> 1.32, A2 0.60 -> 0.66.
+    <Fact>
+    Public Sub CalculationsDependentCostIsSpreadOverItsLines()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim k = Kalkulacija(f)
+            Klik(k.btnIzmjeniZaglavlje)
+            Dim greska As Exception = Nothing
+            JobsPodformeTests.UDijalogu(Of ZavisniTroskoviForm)(Sub() Klik(k.btnNoviZavisni),
+                                                               Sub(d)
+                                                                   Try
+                                                                       d.LookUpZavisniTrosak.EditValue = CType(d.LookUpZavisniTrosak.Properties.DataSource, DataTable).Rows(0)("VM")
+                                                                       JobsPodformeTests.RM("Unesi", d.txtKontoOsnovica, "1310")
+                                                                       JobsPodformeTests.RM("Unesi", d.txtDobavljac, "D1")
+                                                                       JobsPodformeTests.RM("Unesi", d.txtKontoPar, "4320")
+                                                                       JobsPodformeTests.RM("Unesi", d.txtKontoPDV, "2700")
+                                                                       d.txtFaktura.Text = "T-5"
+                                                                       d.deDatumFakture.EditValue = Today
+                                                                       d.ceOsnovica.EditValue = 2.925D : d.cePDV.EditValue = 0D : d.ceIznos.EditValue = 2.925D
+                                                                       ZatvoriPoruke(Sub() Klik(d.btnSnimi))
+                                                                   Catch ex As Exception
+                                                                       greska = ex
+                                                                   Finally
+                                                                       If Not d.IsDisposed AndAlso d.Visible Then d.Close()
+                                                                   End Try
+                                                               End Sub)
+            If greska IsNot Nothing Then Throw greska
+            Assert.Equal(1, k.GVZavTroskovi.RowCount)
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(k.btnSnimiZag)))
+            Sacekaj(10)
+            Assert.Equal(0, ZatvoriPoruke(Sub() JobsStalnaTests.KlikStavke(k.btnServisRasporedZavTroskova)))
+            Dim nc = Function(sifra As String, ulaz As Decimal) Linija(k.GVSta, sifra, ulaz, "RMS_NC", "RMS_ZAVISNI_NIV")
+            Assert.True(SacekajDok(Function() k.GVSta.RowCount = 2 AndAlso nc("A1", 10D)(0) <> 1.2D))
+            Assert.Equal({1.32D, 0.12D}, nc("A1", 10D))
+            Assert.Equal({0.66D, 0.06D}, nc("A2", 20D))
+            Sacekaj(10)
+            ZatvoriPoruke(Sub() k.Close())
         End Using
     End Sub
 
