@@ -372,4 +372,36 @@ Public Class JobsRobno2Tests
         End Using
     End Sub
 
+    ' btnMPPomDok: a line taken by its barcode 3870001 before any article has it keeps no code; once A1 has the barcode (kept
+    ' as the articles' barcodes keep it, the cache reloaded), "check the articles" gives the line A1 and its name.
+    <Fact>
+    Public Sub AuxiliaryDocumentsBarcodeLineTakesItsArticleOnceTheBarcodeIsKnown()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim p = Otvori(Of PomocniDokumentiForm)(f, f.rpMP, f.btnMPPomDok)
+            JobsNarudzbeTests.Ucitana(p)
+            Assert.True(JobsProizvodnjaTests.Ucitan(p))
+            ZatvoriPoruke(Sub() Klik(p.btnNovoZaglavlje))
+            p.txtNaslov.Text = "Prijem po barkodu"
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(p.btnSnimiZag)))
+            Assert.True(SacekajDok(Function() p.GVZag.RowCount = 1 AndAlso CInt(p.GVZag.GetFocusedRowCellValue(p.colPZ_ID)) > 0))
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(p.btnNovaStavka)))
+            p.txtBarKod.Text = "3870001"
+            p.ceKolicina.EditValue = 3D
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(p.btnSnimiSta)))
+            Assert.True(SacekajDok(Function() p.GVSta.RowCount = 1 AndAlso CInt(p.GVSta.GetRowCellValue(0, p.colPS_ID)) > 0))
+            ZatvoriPoruke(Sub() Klik(p.btnOtkaziSta))
+            Assert.Equal("", CStr(p.GVSta.GetRowCellValue(0, p.colPS_SIFRA)))
+            Dim b = classArtikalBarkodovi.InicijalizacijaPraznogDS().Tables(0).NewRow()
+            b("ART_BARKOD") = "3870001" : b("ART_SIFRA") = "A1" : b("ART_MULTIPLIKATOR") = 1S
+            Assert.Equal("", CStr(New classArtikalBarkodovi().SnimiSync(True, b)))
+            classArtikal.QueueArtikalBarkodovi(1)
+            Assert.True(SacekajDok(Function() classArtikal.cacheArtikalBarkodovi IsNot Nothing AndAlso classArtikal.cacheArtikalBarkodovi.Rows.Find("3870001") IsNot Nothing))
+            JobsStalnaTests.KlikStavke(p.btnProvjeraArtikala)
+            Assert.True(SacekajDok(Function() p.GVSta.RowCount = 1 AndAlso CStr(p.GVSta.GetRowCellValue(0, p.colPS_SIFRA)) = "A1"))
+            Assert.Equal("Mlijeko", CStr(p.GVSta.GetRowCellValue(0, "ART_NAZIV")))
+            ZatvoriPoruke(Sub() p.Close())
+        End Using
+    End Sub
+
 End Class
