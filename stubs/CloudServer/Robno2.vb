@@ -13,7 +13,14 @@
 ' made from the stock (Ostali_ZamjeniUlazIzlaz, Ostali_OdLagera), a levelling copied to other warehouses (Nivelacija_Copy),
 ' two calculations joined (Zaduge_SpajanjeDvijeKalkulacije), an inventory's lines from the book stock or a CSV
 ' (Inventure_DodavanjeKnjigovodstvenihSifri, Inventure_ImportCSV), a revaluation's lines (Revalorizacija) and a transfer's
-' lines from the issuing warehouse's stock, a calculation or an inventory's shortages (Prijenosnice_*).
+' lines from the issuing warehouse's stock, a calculation or an inventory's shortages (Prijenosnice_*); a calculation's lines
+' from a sheet or from an invoice a supplier's LineWin exported (Kalkulacije_ImportDS_Excel_Simple,
+' ImportKalkulacija_CloudFaktura) and its dependent costs spread over them (Kalkulacija_RasporedZavisnihTroskova), a
+' levelling's lines from a sheet (Nivelacije_ImportExcel), the auxiliary documents' lines given their barcode's article
+' (PomDok_OsvjezavanjeArtikala).
+' More lists: the auxiliary records' check of a document and their list (KonsolidacijaPomocneEvidencije,
+' PopulateGridPomocneEvidencije), an article's sales and stock per warehouse (ArtikalInfo_Datumi_ZaPripremniCjen) and a
+' warehouse's stock to spread (PomDok_RasporedKolicinaSaLagera).
 Partial Public Class Store
 
     ''' <summary>The answer of an operation of this part, or Nothing for any other operation.</summary>

@@ -7,9 +7,10 @@ Imports LineWin
 ' The retail page's goods jobs whose answers the stand-in cloud server now works out from the kept documents (Robno2.vb):
 ' the store receives its goods through the program's own retail calculation (JobsInventureTests' seed and calculation),
 ' then an inventory is counted and printed through its screen, a second calculation of the same supplier's invoice is
-' refused, more lines come into the calculation from a sheet and from a customer's exported invoice, a levelling is made
-' from a sheet, the calculation's serial numbers are checked and listed, the supplier price lists' screen shows an
-' article's stock, and the store's stock is spread to another warehouse. The licence flag GL_ROBNO is set by the tests
+' refused, more lines come into the calculation from a sheet and from a customer's exported invoice, its dependent cost
+' is spread over its lines, a levelling is made from a sheet, the calculation's serial numbers are checked and listed, the
+' supplier price lists' screen shows an article's stock, the store's stock is spread to another warehouse and an auxiliary
+' document's barcode line takes its article. The licence flag GL_ROBNO is set by the tests
 ' (the stand-in licence server refuses).
 Public Class JobsRobno2Tests
     Implements IDisposable
