@@ -16,7 +16,7 @@
 ' (Fakture_OP_Zatvori_PoRacunu / _Hronoloski: what the ledger's kept lines closed of the invoice, Zatvaranja.vb's reading
 ' per document or chronologically, paid off the instalments in their order into FAO_PLACENO).
 ' The lines' actions of the invoice screen: merging the lines of one code (CloudRMServisi3 Fakture_SpojiIsteSifre), of one
-' code, price and discount (Fakture_SpojiSrodneStavke), the lines sent into the focused one (Fakture_SpojiSelektirane,
+' code and price (Fakture_SpojiSrodneStavke, as classServisiRM names it), the lines sent into the focused one (Fakture_SpojiSelektirane,
 ' Fakture_SpojiUFokusiranuStavku): the first line keeps its prices, its quantities and values become the sums, the
 ' others go; each line's additional text from its article's description, ART_HTMLOPIS (CloudRM AzurirajDodatniTekst).
 ' The headers' actions: a new date for the headers sent (CloudRM5 PromjeniDatumFakrPred), a new partner (and recipient)
@@ -119,6 +119,16 @@ Partial Public Class Store
                 Return Odgovor(op, New Dictionary(Of String, Object) From {{"retDS", FaktStanjaPoSkladistima(firma, s("Sifra"), CInt(v("SkladID")), CDate(v("Datum")), s("StavkaID"))}, {"sMessage", ""}})
             Case "StanjeSaldoArtiklaNaSkladistu"
                 Return Odgovor(op, New Dictionary(Of String, Object) From {{"XDT", FaktStanjaPoSkladistima(firma, s("Sifra"), CInt(v("Skladiste")), CDate(v("Datum")), "", CInt(v("VS")) = 2)}, {"sOdgovor", ""}})
+            Case "Predracuni_KontrolaRaspolozivostiArtikala"
+                ' The invoice screen's availability check: each article of the document's lines with its stock and what is
+                ' available of it (RASPOLOZIVO, as StanjeArtiklaPoSkladistima) in the warehouse on the day sent.
+                Dim t As New DataTable("Raspolozivost")
+                t.Columns.Add("RMS_SIFRA") : t.Columns.Add("STANJE", GetType(Decimal)) : t.Columns.Add("RASPOLOZIVO", GetType(Decimal))
+                For Each sifra In FaktStavke(firma, CInt(v("ID_ili_Skladiste"))).Select(Function(x) Tekst(x, "RMS_SIFRA")).Distinct().ToList()
+                    Dim r = FaktStanjaPoSkladistima(firma, sifra, CInt(v("SkladID")), CDate(v("NaDan")), "").Rows.Cast(Of DataRow)().FirstOrDefault()
+                    t.Rows.Add(sifra, FaktBroj(r, "STANJE"), FaktBroj(r, "RASPOLOZIVO"))
+                Next
+                Return Odgovor(op, New Dictionary(Of String, Object) From {{"DT", t}, {"Odgovor", ""}})
             Case "Artikal_ZadnjaProdaja"
                 Return New Dictionary(Of String, Object) From {{"", FaktZadnjaProdaja(firma, CInt(v("Skladiste")), s("Partner"), s("Sifra"), s("ovajRMSID"))}}
             Case "Artikal_ZadnjaNabavka"
@@ -143,7 +153,7 @@ Partial Public Class Store
                                 st(k) = FaktBroj(prije.Item2, k)
                             Next
                         End If
-                        FaktPreracunaj(st)
+                        FaktPreracunaj(firma, st)
                     Next
                 End SyncLock
                 Return New Dictionary(Of String, Object) From {{"", ""}}
@@ -161,7 +171,7 @@ Partial Public Class Store
                             Case "NaruzbeDob_DonesiNC" : st("RMS_NC") = nc : st("RMS_ULAZNV") = FaktBroj(st, "RMS_ULAZ") * nc
                             Case Else
                                 st("RMS_NC") = Math.Round(nc, Math.Max(0, CInt(v("locGZ"))))
-                                FaktPreracunaj(st)
+                                FaktPreracunaj(firma, st)
                         End Select
                     Next
                 End SyncLock
@@ -205,14 +215,49 @@ Partial Public Class Store
             Case "FEFO3_KnjigaRokova_PopulateGrid", "FEFO3_KnjigaRokova_PopulateGrid_MaleSifre"
                 Return New Dictionary(Of String, Object) From {{"", FaktKnjigaRokova(firma, If(op.Name.EndsWith("MaleSifre"), CInt(v("Godina")), 0))}, {"sMessage", ""}}
             Case "FEFO3_StanjeArtikla"
-                ' The article's stock in the warehouse per expiry date (ROK), from the book's lines.
-                Dim knjiga = FaktKnjigaRokova(firma, 0).Tables(0)
+                ' The lots of a five-character article in the warehouse (FEFO3PregledArtikla, whose pick becomes the line's code):
+                ' each 11-character code of it with stock there, its expiry (ROK) as the code carries it, earliest first.
                 Dim t As New DataTable("Stanje")
                 t.Columns.Add("ART_SIFRA") : t.Columns.Add("ART_NAZIV") : t.Columns.Add("ART_JM") : t.Columns.Add("ROK", GetType(Date)) : t.Columns.Add("STANJE", GetType(Decimal))
-                For Each g In knjiga.Rows.Cast(Of DataRow)().Where(Function(x) Tekst(x, "RMS_SIFRA") = s("malaSifra") AndAlso Tekst(x, "RMZ_SKLADISTE") = s("SkladID")).GroupBy(Function(x) CDate(x("RMS_ROK")).Date).OrderBy(Function(x) x.Key)
-                    t.Rows.Add(s("malaSifra"), g.First()("ART_NAZIV"), g.First()("ART_JM"), g.Key, g.Sum(Function(x) CDec(x("STANJE"))))
+                For Each g In FaktKnjigaRokova(firma, 0).Tables(0).Rows.Cast(Of DataRow)().Where(Function(x) Tekst(x, "RMS_SIFRA").StartsWith(s("malaSifra")) AndAlso Tekst(x, "RMZ_SKLADISTE") = s("SkladID")).
+                                  GroupBy(Function(x) Tekst(x, "RMS_SIFRA")).Where(Function(x) x.Sum(Function(r) CDec(r("STANJE"))) > 0D).OrderBy(Function(x) FaktRokSifre(x.Key))
+                    t.Rows.Add(g.Key, g.First()("ART_NAZIV"), g.First()("ART_JM"), FaktRokSifre(g.Key), g.Sum(Function(x) CDec(x("STANJE"))))
                 Next
                 Dim odgovor As New DataSet("DS") : odgovor.Tables.Add(t)
+                Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
+            Case "FEFO3_Sync_Rokova"
+                ' The book's "Sync Datume": each kept line whose code carries an expiry (clsFEFO3) gets it as its RMS_ROK.
+                SyncLock _lock
+                    For Each st In RobnaTabela(Kept(firma, "Robno", True), "tblRMSta").Rows.Cast(Of DataRow)().Where(Function(x) FaktRokSifre(Tekst(x, "RMS_SIFRA")).HasValue)
+                        st("RMS_ROK") = FaktRokSifre(Tekst(st, "RMS_SIFRA")).Value.ToShortDateString()
+                    Next
+                End SyncLock
+                Return New Dictionary(Of String, Object) From {{"", ""}}
+            Case "FEFO4_ProvjeraUnesenePomocneEvidencije"
+                ' The print's check under FEFO 4 (EvidencijaSerBrForm's own rule): each line of the header (and of a transfer's
+                ' other side) whose article has shelf-life days (ART_DANITRAJANJA) needs expiry records (family SerBr, SB_TIP 3,
+                ' SB_STAID the line) of its quantity; "OK", else the differences, "|"-separated as ParsirajCloudOdgovor splits them.
+                Dim poruke As New List(Of String)
+                SyncLock _lock
+                    Dim sb = Kept(firma, "SerBr", False)
+                    Dim rokovi = If(sb Is Nothing OrElse sb.Tables.Count = 0, New List(Of DataRow), sb.Tables(0).Rows.Cast(Of DataRow)().Where(Function(x) Tekst(x, "SB_TIP") = "3").ToList())
+                    For Each st In {CInt(v("zagID")), CInt(v("otacZagID"))}.Where(Function(x) x > 0).Distinct().SelectMany(Function(x) FaktStavke(firma, x))
+                        If FaktBroj(Red(firma, "Artikli", "ART_SIFRA", st("RMS_SIFRA")), "ART_DANITRAJANJA") <= 0D Then Continue For
+                        Dim kol = FaktBroj(st, "RMS_ULAZ") + FaktBroj(st, "RMS_IZLAZ")
+                        Dim kolRoka = rokovi.Where(Function(x) Tekst(x, "SB_STAID") = Tekst(st, "RMS_ID")).Sum(Function(x) FaktBroj(x, "SB_ULAZ") + FaktBroj(x, "SB_IZLAZ"))
+                        If kol <> kolRoka Then poruke.Add("Artikal " & Tekst(st, "RMS_SIFRA") & " količina na stavci: " & FaktIznos(kol) & ", a ukupna količina po rokovima: " & FaktIznos(kolRoka))
+                    Next
+                End SyncLock
+                Return New Dictionary(Of String, Object) From {{"", If(poruke.Count = 0, "OK", "Postoje razlike u količinama na stavkama i rokovima!|" & String.Join("|", poruke))}}
+            Case "Narudzba_Excel"
+                ' The supplier order's lines as a sheet in the layout its own import reads (NarudzbeDobavForm: "A-Šifra, B-Količina,
+                ' C-Cijena, D-Napomena", the columns CIJENA and NAPOMENA by name): code, ordered quantity, purchase price, note.
+                Dim t As New DataTable("EXCEL")
+                t.Columns.Add("SIFRA") : t.Columns.Add("KOLICINA", GetType(Decimal)) : t.Columns.Add("CIJENA", GetType(Decimal)) : t.Columns.Add("NAPOMENA")
+                For Each st In FaktStavke(firma, CInt(v("ZagID")))
+                    t.Rows.Add(Tekst(st, "RMS_SIFRA"), FaktBroj(st, "RMS_ULAZ"), FaktBroj(st, "RMS_NC"), Tekst(st, "RMS_DODATNIOPIS"))
+                Next
+                Dim odgovor As New DataSet("Narudzba") : odgovor.Tables.Add(t)
                 Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
             Case "PopulateGridManagerIsporukaByte"
                 Dim ms As New IO.MemoryStream()
@@ -383,7 +428,7 @@ Partial Public Class Store
     ''' <summary>
     ''' An article's stock per warehouse on the day (the kept warehouses, or the one sent; lines of headers dated by the day,
     ''' the line being edited left out): STANJE in less out of every document but the orders and pro-formas, ULAZI what
-    ''' the supplier orders (kind 11) order, PREDRACUNI what the pro-formas (3x) and IZLAZI what the customer orders (12, 13)
+    ''' the supplier orders (kind 11) order, PREDRACUNI what the pro-formas (3x) still holding their goods (FaktRezervise) and IZLAZI what the customer orders (12, 13)
     ''' hold (an order keeps its quantity in RMS_ULAZ), RASPOLOZIVO the stock less those two; SALDO the stock's value (at the
     ''' retail value for a retail warehouse, else the purchase value) and CIJENA that value per unit.
     ''' </summary>
@@ -403,11 +448,21 @@ Partial Public Class Store
                 Dim robne = Function(vd As Integer) Not {1, 3}.Contains(vd \ 10)
                 Dim stanje = zbir(robne, "RMS_ULAZ") - zbir(robne, "RMS_IZLAZ")
                 Dim saldo = zbir(robne, If(maloprodaja, "RMS_ULAZMPV", "RMS_ULAZNV")) - zbir(robne, If(maloprodaja, "RMS_IZLAZMPV", "RMS_IZLAZNV"))
-                Dim predracuni = zbir(Function(vd) vd \ 10 = 3, "RMS_IZLAZ"), izlazi = zbir(Function(vd) vd = 12 OrElse vd = 13, "RMS_ULAZ")
+                Dim predracuni = svoje.Where(Function(x) vrsta(x) \ 10 = 3 AndAlso FaktRezervise(x.Item1)).Sum(Function(x) FaktBroj(x.Item2, "RMS_IZLAZ")), izlazi = zbir(Function(vd) vd = 12 OrElse vd = 13, "RMS_ULAZ")
                 t.Rows.Add(sk("SKL_ID"), sk("SKL_NAZIV"), stanje, zbir(Function(vd) vd = 11, "RMS_ULAZ"), predracuni, izlazi, stanje - predracuni - izlazi, saldo, If(stanje = 0D, 0D, Math.Round(saldo / stanje, 4)))
             Next
         End SyncLock
         Return t
+    End Function
+
+    ''' <summary>
+    ''' Whether a pro-forma holds its goods: while its due date (RMZ_DPO) has not passed, unless that date is the day before
+    ''' its own (FaktureForm's KontrolaRaspolozivostiCallBack counts a pro-forma's reservation so).
+    ''' </summary>
+    Private Shared Function FaktRezervise(z As DataRow) As Boolean
+        If Tekst(z, "RMZ_DPO") = "" Then Return True
+        Dim dpo = CDate(z("RMZ_DPO")).Date
+        Return dpo >= Date.Today AndAlso Not (Tekst(z, "RMZ_DATDOK") <> "" AndAlso dpo = CDate(z("RMZ_DATDOK")).Date.AddDays(-1))
     End Function
 
     ''' <summary>A number as the info texts write it (invariant, two decimals at least).</summary>
@@ -465,13 +520,20 @@ Partial Public Class Store
         Return sb.ToString()
     End Function
 
-    ''' <summary>A sales line's values from its quantity out, prices and discount %: the discount's amount, the values without and with tax, the tax and the margin over the purchase value.</summary>
-    Private Shared Sub FaktPreracunaj(st As DataRow)
-        Dim kol = FaktBroj(st, "RMS_IZLAZ"), popust = 1D - FaktBroj(st, "RMS_POPUSTPOS") / 100D
-        Dim vpv = Math.Round(kol * FaktBroj(st, "RMS_VPC") * popust, 2), mpv = Math.Round(kol * FaktBroj(st, "RMS_MPC") * popust, 2), nv = Math.Round(kol * FaktBroj(st, "RMS_NC"), 2)
-        st("RMS_POPUSTV") = Math.Round(kol * FaktBroj(st, "RMS_VPC"), 2) - vpv
-        st("RMS_IZLAZNV") = nv : st("RMS_IZLAZVPV") = vpv : st("RMS_IZLAZMPV") = mpv : st("RMS_IZLAZPOREZV") = mpv - vpv : st("RMS_IZLAZMARZAV") = vpv - nv
-        st("RMS_MARZA") = FaktBroj(st, "RMS_VPC") - FaktBroj(st, "RMS_NC")
+    ''' <summary>
+    ''' A sales line's prices and values worked out again as the invoice screen works them (classRMSta.PreracunFaktSta): the
+    ''' discount (RMS_POPUSTPOS) off the VPC, in a retail invoice (kind x2) off the MPC, which holds there; RMS_POPUSTV and
+    ''' RMS_POREZ per unit, the line values the discounted unit prices times the quantity out.
+    ''' </summary>
+    Private Sub FaktPreracunaj(firma As String, st As DataRow)
+        Dim malo = CInt(FaktBroj(FaktZaglavlja(firma).FirstOrDefault(Function(x) Tekst(x, "RMZ_ID") = Tekst(st, "RMZ_ID")), "RMZ_VD")) Mod 10 = 2
+        Dim kol = FaktBroj(st, "RMS_IZLAZ"), nc = FaktBroj(st, "RMS_NC"), faktor = 1D + FaktBroj(st, "RMS_POREZPOS") / 100D
+        If malo Then st("RMS_VPC") = FaktBroj(st, "RMS_MPC") / faktor Else st("RMS_MPC") = FaktBroj(st, "RMS_VPC") * faktor
+        Dim popust = FaktBroj(st, If(malo, "RMS_MPC", "RMS_VPC")) * FaktBroj(st, "RMS_POPUSTPOS") / 100D
+        Dim vpc = If(malo, (FaktBroj(st, "RMS_MPC") - popust) / faktor, FaktBroj(st, "RMS_VPC") - popust)
+        st("RMS_MARZA") = FaktBroj(st, "RMS_VPC") - nc : st("RMS_POPUSTV") = popust : st("RMS_POREZ") = vpc * faktor - vpc
+        st("RMS_IZLAZNV") = nc * kol : st("RMS_IZLAZMARZAV") = (vpc - nc) * kol : st("RMS_IZLAZVPV") = vpc * kol
+        st("RMS_IZLAZPOREZV") = (vpc * faktor - vpc) * kol : st("RMS_IZLAZMPV") = vpc * faktor * kol
     End Sub
 
     ''' <summary>A new sales line of the header: the article's quantity out at the warehouse's prices (SKC_NC, SKC_CIJENABEZ, SKC_CIJENASA), its tariff and the tariff's percent, its values worked out.</summary>
@@ -485,11 +547,10 @@ Partial Public Class Store
             n("RMS_ID") = NajveciId(ds) + 1 : n("RMZ_ID") = zagId : n("RMS_SIFRA") = sifra : n("RMS_IZLAZ") = kolicina
             n("RMS_NC") = FaktBroj(c, "SKC_NC") : n("RMS_VPC") = FaktBroj(c, "SKC_CIJENABEZ") : n("RMS_MPC") = FaktBroj(c, "SKC_CIJENASA") : n("RMS_POPUSTPOS") = 0D
             n("RMS_TARIFA") = Tekst(a, "ART_TARIFA") : n("RMS_POREZPOS") = FaktBroj(Red(firma, "Tarife", "TAR_BROJ", Tekst(a, "ART_TARIFA")), "TAR_POSTO")
-            n("RMS_POREZ") = CDec(n("RMS_MPC")) - CDec(n("RMS_VPC"))
             For Each k In {"ART_NAZIV", "ART_JM", "ART_KATBR"}.Where(Function(x) t.Columns.Contains(x))
                 n(k) = Tekst(a, k)
             Next
-            FaktPreracunaj(n)
+            FaktPreracunaj(firma, n)
             t.Rows.Add(n)
         End SyncLock
     End Sub
@@ -571,7 +632,7 @@ Partial Public Class Store
             For Each r As DataRow In jedna.Rows
                 Dim isti = t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Tekst(x, "RMS_SIFRA") = Tekst(r, "RMS_SIFRA"))
                 If isti Is Nothing Then t.ImportRow(r) : Continue For
-                For Each c In t.Columns.Cast(Of DataColumn)().Where(Function(x) x.DataType Is GetType(Decimal) AndAlso (x.ColumnName.StartsWith("RMS_ULAZ") OrElse x.ColumnName.StartsWith("RMS_IZLAZ") OrElse x.ColumnName = "RMS_POPUSTV"))
+                For Each c In t.Columns.Cast(Of DataColumn)().Where(Function(x) x.DataType Is GetType(Decimal) AndAlso (x.ColumnName.StartsWith("RMS_ULAZ") OrElse x.ColumnName.StartsWith("RMS_IZLAZ")))
                     isti(c) = FaktBroj(isti, c.ColumnName) + FaktBroj(r, c.ColumnName)
                 Next
             Next
@@ -624,10 +685,19 @@ Partial Public Class Store
         Return ds
     End Function
 
+    ''' <summary>The expiry an 11-character code carries (clsFEFO3: the article's five characters, then yyMMdd); none for another code.</summary>
+    Private Shared Function FaktRokSifre(sifra As String) As Date?
+        Dim rok As Date
+        If sifra.Length = 11 AndAlso Date.TryParseExact(sifra.Substring(5, 6), "yyMMdd", Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, rok) Then Return rok
+        Return Nothing
+    End Function
+
     ''' <summary>
-    ''' The FEFO expiry book (KnjigaRokovaFEFO3): each kept line with an expiry (RMS_ROK) with its header's kind, number, day,
-    ''' partner and warehouse (also as SkladID), its article's name and unit, its quantities in and out, STANJE what it leaves
-    ''' (in less out) and its additional text; of the documents dated in the year sent (0 every year).
+    ''' The FEFO 3 expiry book (KnjigaRokovaFEFO3): with no year its "big codes", each kept stock line (not of an order or
+    ''' pro-forma) whose code carries an expiry; of a year its "small codes", the lines of documents dated then whose code is an
+    ''' article's own five characters with shelf-life days (ART_DANITRAJANJA), waiting for their lot. Each with its header's
+    ''' kind, number, day, partner and warehouse (also as SkladID), its article's name and unit, its quantities in and out,
+    ''' STANJE what it leaves (in less out), its kept expiry (RMS_ROK) and additional text (the lot).
     ''' </summary>
     Private Function FaktKnjigaRokova(firma As String, godina As Integer) As DataSet
         Dim t As New DataTable("KnjigaRokova")
@@ -642,12 +712,17 @@ Partial Public Class Store
             t.Columns.Add(k, GetType(Decimal))
         Next
         SyncLock _lock
-            For Each l In FaktLinije(firma).Where(Function(x) IsDate(Tekst(x.Item2, "RMS_ROK")) AndAlso (godina = 0 OrElse (Tekst(x.Item1, "RMZ_DATDOK") <> "" AndAlso CDate(x.Item1("RMZ_DATDOK")).Year = godina))).OrderBy(Function(x) CInt(x.Item2("RMS_ID")))
+            Dim ima = Function(z As DataRow, st As DataRow) As Boolean
+                          Dim sifra = Tekst(st, "RMS_SIFRA")
+                          If godina = 0 Then Return FaktRokSifre(sifra).HasValue AndAlso Not {1, 3}.Contains(CInt(FaktBroj(z, "RMZ_VD")) \ 10)
+                          Return sifra.Length = 5 AndAlso Tekst(z, "RMZ_DATDOK") <> "" AndAlso CDate(z("RMZ_DATDOK")).Year = godina AndAlso FaktBroj(Red(firma, "Artikli", "ART_SIFRA", sifra), "ART_DANITRAJANJA") > 0D
+                      End Function
+            For Each l In FaktLinije(firma).Where(Function(x) ima(x.Item1, x.Item2)).OrderBy(Function(x) CInt(x.Item2("RMS_ID")))
                 Dim z = l.Item1, st = l.Item2
                 Dim a = Red(firma, "Artikli", "ART_SIFRA", st("RMS_SIFRA"))
                 t.Rows.Add(Tekst(z, "RMZ_DOK"), Tekst(z, "RMZ_PARTNER"), Tekst(st, "RMS_SIFRA"), Tekst(a, "ART_NAZIV"), Tekst(a, "ART_JM"), Tekst(st, "RMS_DODATNIOPIS"),
-                           st("RMS_ID"), If(Tekst(z, "RMZ_VD") = "", CObj(DBNull.Value), z("RMZ_VD")), z("RMZ_SKLADISTE"), z("RMZ_SKLADISTE"), If(Tekst(z, "RMZ_DATDOK") = "", CObj(DBNull.Value), z("RMZ_DATDOK")), CDate(st("RMS_ROK")).Date,
-                           FaktBroj(st, "RMS_ULAZ"), FaktBroj(st, "RMS_IZLAZ"), FaktBroj(st, "RMS_ULAZ") - FaktBroj(st, "RMS_IZLAZ"))
+                           st("RMS_ID"), If(Tekst(z, "RMZ_VD") = "", CObj(DBNull.Value), z("RMZ_VD")), z("RMZ_SKLADISTE"), z("RMZ_SKLADISTE"), If(Tekst(z, "RMZ_DATDOK") = "", CObj(DBNull.Value), z("RMZ_DATDOK")),
+                           If(IsDate(Tekst(st, "RMS_ROK")), CObj(CDate(st("RMS_ROK")).Date), DBNull.Value), FaktBroj(st, "RMS_ULAZ"), FaktBroj(st, "RMS_IZLAZ"), FaktBroj(st, "RMS_ULAZ") - FaktBroj(st, "RMS_IZLAZ"))
             Next
         End SyncLock
         Dim odgovor As New DataSet("KnjigaRokova")
@@ -817,9 +892,9 @@ Partial Public Class Store
     End Function
 
     ''' <summary>
-    ''' Merges an invoice's lines: Fakture_SpojiIsteSifre those of one code, Fakture_SpojiSrodneStavke those of one code, price
-    ''' (RMS_VPC, RMS_MPC) and discount (RMS_POPUSTPOS), the other two the lines of the list into the focused line. The first
-    ''' line of a group keeps its prices; its quantities, values and discount amount become the group's sums; the others go.
+    ''' Merges an invoice's lines: Fakture_SpojiIsteSifre those of one code, Fakture_SpojiSrodneStavke those of one code and price
+    ''' (RMS_VPC, RMS_MPC), the other two the lines of the list into the focused line. The first
+    ''' line of a group keeps its prices; its quantities and values (RMS_ULAZ..., RMS_IZLAZ...) become the group's sums; the others go.
     ''' </summary>
     Private Sub FaktSpojiStavke(firma As String, fazId As Integer, nacin As String, fokusirana As Object, niz As String)
         SyncLock _lock
@@ -827,14 +902,14 @@ Partial Public Class Store
             Dim grupe As IEnumerable(Of IEnumerable(Of DataRow))
             Select Case nacin
                 Case "Fakture_SpojiIsteSifre" : grupe = stavke.GroupBy(Function(x) Tekst(x, "RMS_SIFRA")).Select(Function(g) g.AsEnumerable())
-                Case "Fakture_SpojiSrodneStavke" : grupe = stavke.GroupBy(Function(x) String.Join("|", Tekst(x, "RMS_SIFRA"), FaktBroj(x, "RMS_VPC"), FaktBroj(x, "RMS_MPC"), FaktBroj(x, "RMS_POPUSTPOS"))).Select(Function(g) g.AsEnumerable())
+                Case "Fakture_SpojiSrodneStavke" : grupe = stavke.GroupBy(Function(x) String.Join("|", Tekst(x, "RMS_SIFRA"), FaktBroj(x, "RMS_VPC"), FaktBroj(x, "RMS_MPC"))).Select(Function(g) g.AsEnumerable())
                 Case Else
                     Dim ids = FaktIdovi(niz)
                     Dim prva = stavke.FirstOrDefault(Function(x) Tekst(x, "RMS_ID") = Convert.ToString(fokusirana))
                     If prva Is Nothing Then Exit Sub
                     grupe = {({prva}).Concat(stavke.Where(Function(x) ids.Contains(Tekst(x, "RMS_ID")) AndAlso x IsNot prva))}
             End Select
-            Dim zbirne = stavke(0).Table.Columns.Cast(Of DataColumn)().Where(Function(c) c.DataType Is GetType(Decimal) AndAlso (c.ColumnName.StartsWith("RMS_ULAZ") OrElse c.ColumnName.StartsWith("RMS_IZLAZ") OrElse c.ColumnName = "RMS_POPUSTV")).ToList()
+            Dim zbirne = stavke(0).Table.Columns.Cast(Of DataColumn)().Where(Function(c) c.DataType Is GetType(Decimal) AndAlso (c.ColumnName.StartsWith("RMS_ULAZ") OrElse c.ColumnName.StartsWith("RMS_IZLAZ"))).ToList()
             For Each g In grupe.Select(Function(x) x.ToList()).Where(Function(x) x.Count > 1)
                 For Each c In zbirne
                     g(0)(c) = g.Sum(Function(x) FaktBroj(x, c.ColumnName))
