@@ -176,4 +176,111 @@ Public Class JobsFaktureOdgovoriTests
         End Using
     End Sub
 
+    ' VP invoices: an invoice of A1 x 2 and A2 x 3 in a warehouse with no stock before; the lines' menu "availability check"
+    ' (CloudRMServisi2 Predracuni_KontrolaRaspolozivostiArtikala) shows on each line what the kept documents leave (-2, -3).
+    <Fact>
+    Public Sub AvailabilityCheckShowsWhatTheSavedInvoicesLeave()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim fak = Fakture(f)
+            Assert.Equal(0, NovaFaktura(fak))
+            Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID)) > 0))
+            Stavke(fak, {"A1", 2D, 10D}, {"A2", 3D, 5D})
+            fak.cm_KontrolaRaspolozivosti.PerformClick()
+            ' (the screen adds the column to the lines' table it shows)
+            Dim raspolozivo = Function(sifra As String) fak.GVSta.GetDataRow(fak.GVSta.LocateByValue(0, fak.colRMS_SIFRA, sifra))("RaspolozivostStavke")
+            Assert.True(SacekajDok(Function() fak.GVSta.GetDataRow(0).Table.Columns.Contains("RaspolozivostStavke") AndAlso Not IsDBNull(raspolozivo("A2"))))
+            Assert.Equal(-2D, CDec(raspolozivo("A1")))
+            Assert.Equal(-3D, CDec(raspolozivo("A2")))
+            ZatvoriPoruke(Sub() fak.Close())
+        End Using
+    End Sub
+
+    ' VP other documents (OstaliForm) with the company's expiry tracking by auxiliary records (FEFO 4): A1 given shelf-life
+    ' days, a document of A1 x 5 and A2 x 6 is not printed; the print names A1's quantity against its expiry records
+    ' (CloudRMServisi2 FEFO4_ProvjeraUnesenePomocneEvidencije), not A2, whose expiry is not tracked.
+    <Fact>
+    Public Sub Fefo4PrintAsksForTheExpiryRecordsOfTrackedArticles()
+        Dim a1 = classArtikal.cacheArtikli.Rows.Find("A1")
+        a1("ART_DANITRAJANJA") = 20
+        Call New classArtikal().SnimiAsync(False, a1)
+        Dim staro = GetFirma().PracenjeFEFO
+        GetFirma().PracenjeFEFO = 4
+        Try
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim o = DrugiDokument(f, {"A1", 5D}, {"A2", 6D})
+                Dim poruke = JobsAlatiTests.TekstoviPoruka(Sub() Klik(o.btnPrint))
+                ZatvoriPoruke(Sub() o.Close())
+                Assert.Contains("Artikal A1 količina na stavci: 5.00, a ukupna količina po rokovima: 0.00", poruke.Single())
+                Assert.DoesNotContain("A2", poruke.Single())
+            End Using
+        Finally
+            GetFirma().PracenjeFEFO = staro
+        End Try
+    End Sub
+
+    ' The FEFO 3 expiry book (tools page, btnALKnjigaRokova -> KnjigaRokovaFEFO3, the company tracking expiry in the code):
+    ' an article whose 11-character code carries 30.06.2026 (MLIJE260630), priced in warehouse 1, came in by another
+    ' document without an expiry;
+    ' the book's "big codes" list its line with none, and "Sync Datume..." (CloudRMServisi3 FEFO3_Sync_Rokova) gives it the
+    ' code's date.
+    <Fact>
+    Public Sub Fefo3BookTakesTheExpiryFromTheLotsCode()
+        Dim a = classArtikal.cacheArtikli.NewRow()
+        a("ART_SIFRA") = "MLIJE260630" : a("ART_NAZIV") = "Mlijeko lot" : a("ART_JM") = "l" : a("ART_GRUPA") = 1 : a("ART_TARIFA") = "E" : a("ART_VRSTA") = 0 : a("ART_AKTIVNO") = True
+        Using ca As New classArtikal
+            ca.Snimi(a)
+        End Using
+        Dim c = classCjenovnik.cacheSkladCijene.NewRow()
+        c("SKC_SKLADISTE") = 1 : c("SKC_SIFRA") = "MLIJE260630" : c("SKC_NC") = 8 : c("SKC_CIJENABEZ") = 10 : c("SKC_CIJENASA") = 11.7 : c("SKC_AKTIVNO") = True
+        classCjenovnik.cacheSkladCijene.Rows.Add(c)
+        Assert.True(classCjenovnik.SnimiBezWriteXML(c))
+        Assert.True(SacekajDok(Function()
+                                   classArtikal.QueueArtikli(1)
+                                   Return classArtikal.cacheArtikli.Rows.Find("MLIJE260630") IsNot Nothing
+                               End Function))
+        Dim staro = GetFirma().PracenjeFEFO
+        Try
+            Using f As New MainForm
+                Dim h = f.Handle
+                ZatvoriPoruke(Sub() DrugiDokument(f, {"MLIJE260630", 4D}).Close())
+                GetFirma().PracenjeFEFO = 3
+                Dim k = JobsAlatiTests.Pokreni(Of KnjigaRokovaFEFO3)(f, f.rpALATI, f.btnALKnjigaRokova)
+                Dim rok = Function() k.GView.GetRowCellValue(k.GView.LocateByValue(0, k.colRMS_SIFRA, "MLIJE260630"), k.colRMS_ROK)
+                Assert.True(SacekajDok(Function() k.GView.RowCount = 1))
+                Assert.True(IsDBNull(rok()))
+                Assert.Equal(0, ZatvoriPoruke(Sub() k.cboOpcije.EditValue = 2S))
+                Assert.True(SacekajDok(Function() Not IsDBNull(rok())))
+                Assert.Equal(New Date(2026, 6, 30), CDate(rok()))
+                k.Close()
+            End Using
+        Finally
+            GetFirma().PracenjeFEFO = staro
+        End Try
+    End Sub
+
+    ''' <summary>A VP other document (OstaliForm) of today saved with the lines given (code, quantity in); the screen, open.</summary>
+    Private Shared Function DrugiDokument(ByVal f As MainForm, ByVal ParamArray stavke As Object()()) As OstaliForm
+        Dim o = Otvori(Of OstaliForm)(f, f.rpVP, f.btnVPOstaliDokumenti)
+        Dim h = o.Handle
+        JobsDokumenti2Tests.Ucitana(o)
+        Assert.True(SacekajDok(Function() o.GCZag.DataSource IsNot Nothing AndAlso o.btnNovoZaglavlje.Enabled))
+        Klik(o.btnNovoZaglavlje)
+        o.txtBroj.Text = "1" : o.deDatum.EditValue = Today : o.txtTipDok.Text = "Zapisnik 1"
+        Assert.Equal(0, ZatvoriPoruke(Sub() Klik(o.btnSnimiZag)))
+        Assert.True(SacekajDok(Function() o.GVZag.RowCount = 1 AndAlso CInt(o.GVZag.GetFocusedRowCellValue(o.colRMZ_ID)) > 0))
+        Assert.Equal(0, ZatvoriPoruke(Sub() Klik(o.btnNovaStavka)))
+        For Each s In stavke
+            ZatvoriPoruke(Sub() JobsDokumenti2Tests.Unesi(o.txtSifra, CStr(s(0))))
+            o.ceUlaz.EditValue = s(1)
+            ZatvoriPoruke(Sub() JobsDokumenti2Tests.Unesi(o.ceUlaz, CStr(s(1))))
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(o.btnSnimiSta)))
+        Next
+        Assert.True(SacekajDok(Function() o.GVSta.RowCount = stavke.Length))
+        ZatvoriPoruke(Sub() Klik(o.btnOtkaziSta))
+        Sacekaj(10)
+        Return o
+    End Function
+
 End Class
