@@ -165,10 +165,10 @@ Partial Public Class Store
                     For Each st In FaktStavke(firma, CInt(v("ZagID")))
                         Dim nc = FaktBroj(cijene.FirstOrDefault(Function(x) Tekst(x, "SKC_SKLADISTE") = sklad AndAlso Tekst(x, "SKC_SIFRA") = Tekst(st, "RMS_SIFRA")), "SKC_NC")
                         Select Case op.Name
-                            Case "NarudzbeDob_PotvrdiSveKolicine" : st("RMS_IZLAZ") = FaktBroj(st, "RMS_ULAZ") ' an order's confirmed quantity is its line's RMS_IZLAZ (NarudzbeDobavForm)
+                            Case "NarudzbeDob_PotvrdiSveKolicine" : st("RMS_IZLAZ") = FaktBroj(st, "RMS_POS_UDIOZAVODA") ' NarudzbeDobavForm: ordered RMS_POS_UDIOZAVODA, confirmed RMS_IZLAZ
                             Case "NarudzbeDob_PonistiPotvrdjeneKolicine" : st("RMS_IZLAZ") = 0D
-                            Case "NarudzbeDob_PonistiNC" : st("RMS_NC") = 0D : st("RMS_ULAZNV") = 0D
-                            Case "NaruzbeDob_DonesiNC" : st("RMS_NC") = nc : st("RMS_ULAZNV") = FaktBroj(st, "RMS_ULAZ") * nc
+                            Case "NarudzbeDob_PonistiNC" : st("RMS_NC") = 0D
+                            Case "NaruzbeDob_DonesiNC" : st("RMS_NC") = nc
                             Case Else
                                 st("RMS_NC") = Math.Round(nc, Math.Max(0, CInt(v("locGZ"))))
                                 FaktPreracunaj(firma, st)
@@ -255,7 +255,7 @@ Partial Public Class Store
                 Dim t As New DataTable("EXCEL")
                 t.Columns.Add("SIFRA") : t.Columns.Add("KOLICINA", GetType(Decimal)) : t.Columns.Add("CIJENA", GetType(Decimal)) : t.Columns.Add("NAPOMENA")
                 For Each st In FaktStavke(firma, CInt(v("ZagID")))
-                    t.Rows.Add(Tekst(st, "RMS_SIFRA"), FaktBroj(st, "RMS_ULAZ"), FaktBroj(st, "RMS_NC"), Tekst(st, "RMS_DODATNIOPIS"))
+                    t.Rows.Add(Tekst(st, "RMS_SIFRA"), FaktBroj(st, "RMS_POS_UDIOZAVODA"), FaktBroj(st, "RMS_NC"), Tekst(st, "RMS_DODATNIOPIS"))
                 Next
                 Dim odgovor As New DataSet("Narudzba") : odgovor.Tables.Add(t)
                 Return New Dictionary(Of String, Object) From {{"", odgovor}, {"sMessage", ""}}
@@ -329,7 +329,7 @@ Partial Public Class Store
                 Return New Dictionary(Of String, Object) From {{"", ""}}
             Case "NarudzbeDobavljaca_ImportDS_Excel_Simple"
                 ' The sheet's columns as NarudzbeDobavForm names them: A the code, B the quantity, C the price (CIJENA, the
-                ' purchase price), D a note; each row a line of the supplier order (quantity in RMS_ULAZ, the order's own).
+                ' purchase price), D a note; each row a line of the supplier order (ordered quantity in RMS_POS_UDIOZAVODA, as its screen keeps it).
                 Dim dt = CType(v("DS"), DataSet).Tables(0)
                 SyncLock _lock
                     Dim ds = Kept(firma, "Robno", True)
@@ -338,7 +338,7 @@ Partial Public Class Store
                         Dim kol = CDec(Val(Convert.ToString(r(1)))), nc = If(dt.Columns.Contains("CIJENA"), FaktBroj(r, "CIJENA"), 0D)
                         Dim n = t.NewRow()
                         n("RMS_ID") = NajveciId(ds) + 1 : n("RMZ_ID") = CInt(v("uZagID")) : n("RMS_SIFRA") = Convert.ToString(r(0)).Trim()
-                        n("RMS_ULAZ") = kol : n("RMS_FC") = nc : n("RMS_NC") = nc : n("RMS_ULAZNV") = Math.Round(kol * nc, 2)
+                        n("RMS_POS_UDIOZAVODA") = kol : n("RMS_FC") = nc : n("RMS_NC") = nc
                         If dt.Columns.Contains("NAPOMENA") Then n("RMS_DODATNIOPIS") = Tekst(r, "NAPOMENA")
                         t.Rows.Add(n)
                     Next
@@ -429,7 +429,7 @@ Partial Public Class Store
     ''' An article's stock per warehouse on the day (the kept warehouses, or the one sent; lines of headers dated by the day,
     ''' the line being edited left out): STANJE in less out of every document but the orders and pro-formas, ULAZI what
     ''' the supplier orders (kind 11) order, PREDRACUNI what the pro-formas (3x) still holding their goods (FaktRezervise) and IZLAZI what the customer orders (12, 13)
-    ''' hold (an order keeps its quantity in RMS_ULAZ), RASPOLOZIVO the stock less those two; SALDO the stock's value (at the
+    ''' hold (a customer order keeps its quantity in RMS_ULAZ, a supplier order in RMS_POS_UDIOZAVODA), RASPOLOZIVO the stock less those two; SALDO the stock's value (at the
     ''' retail value for a retail warehouse, else the purchase value) and CIJENA that value per unit.
     ''' </summary>
     Private Function FaktStanjaPoSkladistima(firma As String, sifra As String, skladiste As Integer, naDan As Date, bezStavke As String, Optional maloprodaja As Boolean = False) As DataTable
@@ -449,7 +449,7 @@ Partial Public Class Store
                 Dim stanje = zbir(robne, "RMS_ULAZ") - zbir(robne, "RMS_IZLAZ")
                 Dim saldo = zbir(robne, If(maloprodaja, "RMS_ULAZMPV", "RMS_ULAZNV")) - zbir(robne, If(maloprodaja, "RMS_IZLAZMPV", "RMS_IZLAZNV"))
                 Dim predracuni = svoje.Where(Function(x) vrsta(x) \ 10 = 3 AndAlso FaktRezervise(x.Item1)).Sum(Function(x) FaktBroj(x.Item2, "RMS_IZLAZ")), izlazi = zbir(Function(vd) vd = 12 OrElse vd = 13, "RMS_ULAZ")
-                t.Rows.Add(sk("SKL_ID"), sk("SKL_NAZIV"), stanje, zbir(Function(vd) vd = 11, "RMS_ULAZ"), predracuni, izlazi, stanje - predracuni - izlazi, saldo, If(stanje = 0D, 0D, Math.Round(saldo / stanje, 4)))
+                t.Rows.Add(sk("SKL_ID"), sk("SKL_NAZIV"), stanje, zbir(Function(vd) vd = 11, "RMS_POS_UDIOZAVODA"), predracuni, izlazi, stanje - predracuni - izlazi, saldo, If(stanje = 0D, 0D, Math.Round(saldo / stanje, 4)))
             Next
         End SyncLock
         Return t
@@ -632,7 +632,7 @@ Partial Public Class Store
             For Each r As DataRow In jedna.Rows
                 Dim isti = t.Rows.Cast(Of DataRow)().FirstOrDefault(Function(x) Tekst(x, "RMS_SIFRA") = Tekst(r, "RMS_SIFRA"))
                 If isti Is Nothing Then t.ImportRow(r) : Continue For
-                For Each c In t.Columns.Cast(Of DataColumn)().Where(Function(x) x.DataType Is GetType(Decimal) AndAlso (x.ColumnName.StartsWith("RMS_ULAZ") OrElse x.ColumnName.StartsWith("RMS_IZLAZ")))
+                For Each c In t.Columns.Cast(Of DataColumn)().Where(Function(x) x.DataType Is GetType(Decimal) AndAlso (x.ColumnName.StartsWith("RMS_ULAZ") OrElse x.ColumnName.StartsWith("RMS_IZLAZ") OrElse x.ColumnName = "RMS_POS_UDIOZAVODA"))
                     isti(c) = FaktBroj(isti, c.ColumnName) + FaktBroj(r, c.ColumnName)
                 Next
             Next

@@ -260,6 +260,39 @@ Public Class JobsFaktureOdgovoriTests
         End Try
     End Sub
 
+    ' VP supplier orders (NarudzbeDobavForm): an order of A1 x 4 and A2 x 6 (ordered, "N.Količina"); "confirm all quantities"
+    ' (CloudRM NarudzbeDob_PotvrdiSveKolicine) makes the confirmed quantities ("P.Količina") 4 and 6, and the order's Excel
+    ' export (CloudRM Narudzba_Excel) lays its lines out as its own sheet import reads them: code, quantity.
+    <Fact>
+    Public Sub SupplierOrderConfirmsItsQuantitiesAndExportsItsLines()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim nar = JobsNarudzbeTests.Dobavljaca(f, f.rpVP, f.btnVPNaruzbeDobavljaca)
+            Klik(nar.btnNovoZaglavlje)
+            JobsDokumenti2Tests.Unesi(nar.txtDobavljac, "K1")
+            nar.LookUpSkladista.EditValue = 1
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(nar.btnSnimiZag)))
+            Assert.True(SacekajDok(Function() nar.GVZag.RowCount = 1 AndAlso CInt(nar.GVZag.GetFocusedRowCellValue(nar.colRMZ_ID)) > 0))
+            For Each s In {({"A1", 4D}), ({"A2", 6D})}
+                Klik(nar.btnNovaStavka)
+                Assert.True(JobsDokumenti2Tests.Unesi(nar.txtSifra, CStr(s(0))))
+                nar.ceKolicina.EditValue = s(1)
+                JobsDokumenti2Tests.Unesi(nar.ceKolicina, CStr(s(1)))
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(nar.btnSnimiSta)))
+            Next
+            Assert.True(SacekajDok(Function() nar.GVSta.RowCount = 2 AndAlso Enumerable.Range(0, 2).All(Function(i) CInt(nar.GVSta.GetRowCellValue(i, nar.colRMS_ID)) > 0)))
+            Dim potvrdjeno = Function() Enumerable.Range(0, 2).Select(Function(i) nar.GVSta.GetRowCellValue(i, nar.colRMS_SIFRA) & "|" & CDec(If(nar.GVSta.GetRowCellValue(i, nar.colRMS_IZLAZ), 0D))).OrderBy(Function(t) t).ToArray()
+            Dim klikni = Sub(b As DevExpress.XtraBars.BarItem) GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(b, New Object() {Nothing})
+            Assert.Equal(0, ZatvoriPoruke(Sub() klikni(nar.btnPotvrdaKolicina)))
+            Assert.True(SacekajDok(Function() potvrdjeno().SequenceEqual({"A1|4", "A2|6"})))
+            Assert.Equal(0, ZatvoriPoruke(Sub() klikni(nar.btnExportXLSX)))
+            Dim x = Application.OpenForms.OfType(Of ExportToExcelForm)().Single()
+            Assert.Equal({"A1|4", "A2|6"}, x.inDT.Rows.Cast(Of DataRow)().Select(Function(r) r("SIFRA") & "|" & CDec(r("KOLICINA"))).OrderBy(Function(t) t).ToArray())
+            x.Close()
+            ZatvoriPoruke(Sub() nar.Close())
+        End Using
+    End Sub
+
     ''' <summary>A VP other document (OstaliForm) of today saved with the lines given (code, quantity in); the screen, open.</summary>
     Private Shared Function DrugiDokument(ByVal f As MainForm, ByVal ParamArray stavke As Object()()) As OstaliForm
         Dim o = Otvori(Of OstaliForm)(f, f.rpVP, f.btnVPOstaliDokumenti)
