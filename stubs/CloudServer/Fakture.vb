@@ -22,13 +22,15 @@
 ' The headers' actions: a new date for the headers sent (CloudRM5 PromjeniDatumFakrPred), a new partner (and recipient)
 ' for them (CloudRMServisi PromjenaPartneraNaDokumentu). The reversals' sub-kinds already used (CloudRMServisi7
 ' Reversi_MRU: the kept headers' distinct REZ_PodVD).
-' Also the articles' stock per warehouse, last sale and last purchase, the FEFO book, the inventory differences, a substitute
-' article's months, the recipients, the service wizard's and the delivery manager's lists, the combined supplier orders' and
-' the price list's labels' prints, and the lines' discounts, prices, confirmed quantities and new lines (wizard, handheld
-' readers, sheet imports, inventory differences); each described at its function below. Left unanswered: the FEFO
-' allocations (DodavanjeRokova_*, FEFOUnion*, FEFO3_Prijenosnice, FEFO3_Sync_Rokova, FEFO4_*), whose splitting of lines over
-' lots is named nowhere, and the prints and checks whose figures no code names (PrintZaostaci, Report_NarucenoIsporuceno,
-' Narudzbe_KontrolniSaCentralnimSkladistem, Narudzba_Excel, FaktureSch_FixJob).
+' Also the articles' stock per warehouse and the invoice's availability check, last sale and last purchase, the FEFO 3
+' book (its lists, lots and date sync) and the FEFO 4 print check, the inventory differences, a substitute article's months,
+' the recipients, the service wizard's and the delivery manager's lists, the combined supplier orders' and the price list's
+' labels' prints, the supplier order's sheet, and the lines' discounts, prices, confirmed quantities and new lines (wizard,
+' handheld readers, sheet imports, inventory differences); each described at its function below. A sales line's values are
+' worked out as the invoice screen works them (classRMSta.PreracunFaktSta). Left unanswered: the FEFO allocations over lots
+' (DodavanjeRokova_*, FEFOUnion*, FEFO3_Prijenosnice), what each does to a line named nowhere, and what no code names the
+' figures or columns of (PrintZaostaci, Report_NarucenoIsporuceno, Narudzbe_KontrolniSaCentralnimSkladistem,
+' FaktureSch_FixJob).
 Partial Public Class Store
 
     ''' <summary>The answer of an operation of this part, or Nothing for any other operation.</summary>
