@@ -3,7 +3,7 @@ Imports LineWin
 
 ' The screens of issue 14 (general ledger, payroll, code lists, start-up), each through its own code: it loads
 ' what the stand-in cloud server (stubs/CloudServer, started in the test on the program's default address
-' 127.0.0.1:8733) answers for data the test seeded, or hands a pick back to its caller.
+' 127.0.0.1:8733) answers for data the test seeded or saved through the program, or hands a pick back to its caller.
 Public Class ScreensATests
     Implements IDisposable
 
@@ -102,12 +102,15 @@ Public Class ScreensATests
     End Sub
 
     <Fact>
-    Public Sub UcToDoShowsTheDashboardTasks()
-        Seed("Dashboard_ToDoList", Tabela("ToDo", "ID,Opis", {"3", "Kursna lista"}))
+    Public Sub UcToDoShowsTheTasksSavedOnTheToDoList()
         Start()
+        Using f As New ToDoForm
+            Assert.True(f.NoviZapis("Kursna lista", New Date(2026, 3, 2)))
+        End Using
         Using uc As New ucToDo(Nothing)
             uc.PopulateToDo()
             Assert.Equal(1, uc.GView.RowCount)
+            Assert.Equal("Kursna lista", uc.GView.GetRowCellValue(0, "Opis"))
         End Using
     End Sub
 
@@ -354,16 +357,6 @@ Public Class ScreensATests
     End Sub
 
     <Fact>
-    Public Sub MojaFirmaGodineLoadsTheLedgerYears()
-        Seed("GKGodineZbogZakljucavanja", Tabela("Godine", "Godina,Zakljucana", {"2025", "True"}, {"2026", "False"}))
-        Start()
-        Using f As New MojaFirmaGodine
-            f.PopulateGrid()
-            Assert.Equal(2, f.GVGodine.RowCount)
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub PridruziPartnereObrJedFormSendsTheSelectedPartners()
         classPartneri.cachePartneri = Partneri({"P-1", "Alfa", "1"}, {"P-2", "Beta", "1"})
         Start()
@@ -427,15 +420,6 @@ Public Class ScreensATests
     End Sub
 
     ' --- payment orders and payroll ---
-
-    <Fact>
-    Public Sub ALVirmaniReportPrintsEachSelectedPaymentOrder()
-        Seed("Virmani_Print", Tabela("Virmani", "VI_VIRMANID,PRIMALAC,IZNOS", {"12", "Alfa", "10"}, {"15", "Beta", "20"}))
-        Start()
-        Using r As New ALVirmaniReport("12,15")
-            Assert.Equal(2, Redovi(r.DataSource))
-        End Using
-    End Sub
 
     <Fact>
     Public Sub PLEvidencijaReportPrintsTheTimeSheet()

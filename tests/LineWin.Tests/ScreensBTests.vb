@@ -3,12 +3,12 @@ Imports System.ServiceModel
 Imports System.ServiceModel.Channels
 Imports System.Xml
 Imports System.Xml.Serialization
-Imports ICSharpCode.SharpZipLib.Zip
 Imports LineWin
 
 ' The screens of issue 15 (part B), each through its own code. The services answer from a small host on
 ' 127.0.0.1:8733/bl/ (the address the program's settings give to Get_BL_Service_URI) that replies to every
-' operation with the body (and header) a test sets, and keeps the request it got.
+' operation with the body (and header) a test sets, and keeps the request it got; a test whose answer the stand-in cloud
+' server (stubs/CloudServer) works out from what the program saved runs that server in the host's place (StandIn).
 <Collection("CloudBaseAddress 127.0.0.1:8733")>
 Public Class ScreensBTests
     Implements IDisposable
@@ -73,6 +73,7 @@ Public Class ScreensBTests
 
     Private ReadOnly service As New AnyOperationHost
     Private ReadOnly host As ServiceHost
+    Private server As CloudServer.Server
 
     Public Sub New()
         host = New ServiceHost(service, New Uri(modPomocneFunkcije.CloudBaseAddress() & "bl/"))
@@ -86,8 +87,43 @@ Public Class ScreensBTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        host.Close()
+        If server IsNot Nothing Then server.Stop() Else host.Close()
     End Sub
+
+    ''' <summary>The stand-in cloud server in the host's place, the program signed in to it.</summary>
+    Private Sub StandIn()
+        host.Close()
+        Prijavi()
+        server = StandInServer()
+    End Sub
+
+    ''' <summary>
+    ''' A goods document saved as the goods screens save one: its header through the program's own save (classRMSnimiZagAsync),
+    ''' then its lines as a table (classRMSnimiStaAsync): the columns named comma-joined, typed by the first line's values, a
+    ''' row a line. Its id.
+    ''' </summary>
+    Friend Shared Function Dokument(ByVal zaglavlje As classRMZag, ByVal kolone As String, ParamArray linije As Object()()) As Integer
+        Dim poruka As String = ""
+        Dim id = New classRMSnimiZagAsync(True, zaglavlje, "", "").SnimiZagSync(poruka)
+        Assert.Equal("", poruka)
+        Assert.True(id > 0)
+        If linije.Length = 0 Then Return id
+        Dim dt As New DataTable("tblRMSta")
+        ' The lines grid's columns of the article, which that save takes off first.
+        For Each k In {"ART_NAZIV", "ART_KATBR", "ART_JM", "ART_GRUPA", "ART_POS_PLUKASE", "AGP_NAZIV", "DoktorIme", "RMS_MARZAPOS", "ART_PROIZVID", "CUSTOMSUMMPV"}
+            dt.Columns.Add(k)
+        Next
+        Dim imena = kolone.Split(","c)
+        For i = 0 To imena.Length - 1
+            dt.Columns.Add(imena(i), linije(0)(i).GetType())
+        Next
+        For Each l In linije
+            dt.Rows.Add(Enumerable.Repeat(Of Object)(Nothing, 10).Concat(l).ToArray())
+        Next
+        Call New classRMSnimiStaAsync().SnimiSveStavkePrekoDT_SaBrisanjemPostojecih(dt, id, poruka)
+        Assert.Equal("", poruka)
+        Return id
+    End Function
 
     ' Two rows of the given columns (values "<column>1", "<column>2", or 1 and 2 for an Integer column).
     Private Shared Function Tabela(ByVal ime As String, ParamArray kolone As String()) As DataSet
@@ -259,16 +295,24 @@ Public Class ScreensBTests
         End Using
     End Sub
 
+    ' A supplier order of warehouse 3 (4 of A1 at NC 2.50) and an empty calculation saved: the order listed and chosen, its
+    ' line becomes the calculation's line in.
     <Fact>
     Public Sub KalkulacijeServisiFormMakesCostingItemsFromTheChosenOrders()
-        Odgovor("Kalkulacija_ServisIzNarudzbe", "")
-        Using f As New KalkulacijeServisiForm With {.myUZagID = 41, .mySkladiste = 3, .myVrstaSkladista = VrsteSkladista.VeleprodajnoSkladiste}
-            f.gcNarudzbe.DataSource = Tabela("Narudzbe", "RMZ_ID", "RMZ_DOK").Tables(0)
+        StandIn()
+        Dokument(New classRMZag With {.P02_RMZ_SKLADISTE = 3, .P09_RMZ_VD = 11, .P03_RMZ_DOK = "N-1", .P04_RMZ_DATDOK = Today}, "RMS_SIFRA,RMS_IZLAZ,RMS_NC", {"A1", 4D, 2.5D})
+        Dim kalkulacija = Dokument(New classRMZag With {.P02_RMZ_SKLADISTE = 3, .P09_RMZ_VD = 61, .P03_RMZ_DOK = "K-1", .P04_RMZ_DATDOK = Today}, "")
+        Using f As New KalkulacijeServisiForm With {.myUZagID = kalkulacija, .mySkladiste = 3, .myVrstaSkladista = VrsteSkladista.VeleprodajnoSkladiste}
+            f.dtNaDan.DateTime = Today
+            f.PopulateGrid()
+            Assert.Equal(1, f.gvNarudzbe.RowCount)
             f.gvNarudzbe.SelectAll()
             Assert.Equal("", f.Kreiraj())
-            Assert.Contains("<nizNarudzbi>1,2</nizNarudzbi>", service.LastBody)
-            Assert.Contains("<uZagID>41</uZagID>", service.LastBody)
         End Using
+        Dim linija = classRMSta.PopulateGridStaKalk(kalkulacija).Rows.Cast(Of DataRow)().Single()
+        Assert.Equal("A1", linija("RMS_SIFRA"))
+        Assert.Equal(4D, CDec(linija("RMS_ULAZ")))
+        Assert.Equal(2.5D, CDec(linija("RMS_NC")))
     End Sub
 
     <Fact>
@@ -283,29 +327,35 @@ Public Class ScreensBTests
         End Using
     End Sub
 
+    ' A levelling of A1 and A2 in warehouse 5, saved as the goods screens save one, copied to the warehouse chosen (3):
+    ' warehouse 3 lists the copy of the day with both lines.
     <Fact>
     Public Sub NivelacijaCopyFormCopiesToTheChosenWarehouses()
-        Odgovor("Nivelacija_Copy", "")
-        Using f As New NivelacijaCopyForm With {.MyZagID = 12, .MySkladID = 3, .myVS = VrsteSkladista.MaloprodajnoSkladiste}
+        StandIn()
+        Dim nivelacija = Dokument(New classRMZag With {.P02_RMZ_SKLADISTE = 5, .P09_RMZ_VD = 72, .P03_RMZ_DOK = "1", .P04_RMZ_DATDOK = New Date(2026, 1, 5)}, "RMS_SIFRA", {"A1"}, {"A2"})
+        Using f As New NivelacijaCopyForm With {.MyZagID = nivelacija, .MySkladID = 5, .myVS = VrsteSkladista.MaloprodajnoSkladiste}
+            f.dtDatum.DateTime = Today
             f.gcSkladista.DataSource = Skladista()
-            f.gvSkladista.SelectAll()
-            Dim ds As DataSet = f.SkladistaDS()
-            Assert.Equal(2, ds.Tables(0).Rows.Count)
-            Assert.Equal("", f.Kopiraj(ds))
-            Assert.Contains("<ZagID>12</ZagID>", service.LastBody)
+            f.gvSkladista.SelectRow(0)
+            Assert.Equal("", f.Kopiraj(f.SkladistaDS()))
         End Using
+        Dim kopija = classRMZag.PopulateGridZagNivInv("3", 0, 0, CShort(Today.Year), CShort(Today.Month)).Rows.Cast(Of DataRow)().Single()
+        Assert.Equal(Today, CDate(kopija("RMZ_DATDOK")))
+        Assert.Equal({"A1", "A2"}, classRMSta.PopulateGridStaNivelacije(CInt(kopija("RMZ_ID"))).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("RMS_SIFRA"))).OrderBy(Function(x) x).ToArray())
     End Sub
 
+    ' Two rows of supplier D-9's sheet imported: the suppliers' price lists hold them under D-9.
     <Fact>
     Public Sub CjenDobavImportFormImportsThePriceListOfTheSupplier()
-        Odgovor("CD_Import", "")
+        StandIn()
         Dim pozvan As Integer = -1
-        Using f As New CjenDobavImportForm With {.DobavljacSifra = "D-9", .dtImport = Tabela("CjenovnikDobav", "KATBR", "NAZIV").Tables(0)}
+        Using f As New CjenDobavImportForm With {.DobavljacSifra = "D-9", .dtImport = Tabela("CjenovnikDobav", "CD_KATBR", "CD_NAZIV").Tables(0)}
             f.SetCallBackDelegat = Sub(id As Integer) pozvan = id
             Assert.True(f.Importuj())
-            Assert.Contains("<Dobavljac>D-9</Dobavljac>", service.LastBody)
             Assert.Equal(0, pozvan)
         End Using
+        Assert.Equal({"CD_KATBR1|CD_NAZIV1|D-9", "CD_KATBR2|CD_NAZIV2|D-9"}, classCjenovnik.PopulateGridCjenDobav().Rows.Cast(Of DataRow)().
+                     Select(Function(r) r("CD_KATBR") & "|" & r("CD_NAZIV") & "|" & r("CD_DOBAVLJAC")).OrderBy(Function(x) x).ToArray())
     End Sub
 
     <Fact>
@@ -320,14 +370,17 @@ Public Class ScreensBTests
         End Using
     End Sub
 
+    ' Two barcodes imported from a file's rows: the barcodes' list, refreshed, shows them with their articles.
     <Fact>
-    Public Sub BarCodeManagerSendsTheImportedBarcodes()
-        Odgovor("Barkodovi_ImportDT", "")
+    Public Sub BarCodeManagerShowsTheImportedBarcodes()
+        StandIn()
         Using f As New BarCodeManager
             ' A table of its own, as Import_CSV_DT reads it from the file.
             Assert.Equal("", f.Importuj(Tabela("CSV", "ART_SIFRA", "ART_BARKOD").Tables(0).Copy()))
-            Assert.Equal(Tempuri & "ICloudRMServisi3/Barkodovi_ImportDT", service.LastAction)
-            Assert.Contains("ART_BARKOD2", service.LastBody)
+            classArtikal.QueueArtikalBarkodovi(2)
+            f.PopulateGrid()
+            Assert.Equal({"ART_BARKOD1|ART_SIFRA1", "ART_BARKOD2|ART_SIFRA2"}, CType(f.gcBarKodovi.DataSource, DataTable).Rows.Cast(Of DataRow)().
+                         Select(Function(r) r("ART_BARKOD") & "|" & r("ART_SIFRA")).OrderBy(Function(x) x).ToArray())
         End Using
     End Sub
 
@@ -400,31 +453,34 @@ Public Class ScreensBTests
         End Using
     End Sub
 
+    ' A reversal R-3 to Servis d.o.o. with its line A1 (Busilica), saved through the service client that ReversiForm's classes
+    ' save with: its dispatch note names it and binds the line.
     <Fact>
     Public Sub ReversiOtpremaRptShowsTheItemsOfTheRevers()
-        Dim ds As New DataSet("NewDataSet")
-        Dim dt As DataTable = ds.Tables.Add("DTRevers")
-        For Each k As String In {"REZ_DOK", "REZ_PRIMALACOPIS", "RES_SIFRA", "RES_SIFRAOPIS"}
-            dt.Columns.Add(k, GetType(String))
-        Next
-        dt.Columns.Add("REZ_DATDOK", GetType(Date))
-        dt.Rows.Add("R-3", "Servis d.o.o.", "A1", "Busilica", New Date(2025, 2, 3))
-        Odgovor("PrintRevers", ds)
-        Using r As New ReversiOtpremaRpt(3, 0)
+        StandIn()
+        Dim c As New CloudRMSCH.CloudRMSCHClient
+        c.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudRMSCH"))
+        Dim id = c.SaveRevZag(New CloudRMSCH.RMRevZagReq(gFirmaGUID, True, New CloudRMSCH.classRMRevZag With {.P02_REZ_SKLADISTE = 1, .P03_REZ_DOK = "R-3", .P04_REZ_DATDOK = New Date(2025, 2, 3), .P16_REZ_PRIMALACOPIS = "Servis d.o.o."})).newID
+        c.SaveRevSta(New CloudRMSCH.RMRevStaReq(gFirmaGUID, True, 0, New CloudRMSCH.classRMRevSta With {.P02_REZ_ID = id, .P03_RES_SIFRA = "A1", .P04_RES_SIFRAOPIS = "Busilica", .P05_RES_KOLICINA = 2D}))
+        c.Close()
+        Using r As New ReversiOtpremaRpt(id, 0)
             Assert.Contains("R-3", r.txtSubTitle.Text)
             Assert.Equal("DTRevers", r.DataMember)
+            Assert.Equal("Busilica", CType(r.DataSource, DataSet).Tables("DTRevers").Rows.Cast(Of DataRow)().Single()("RES_SIFRAOPIS"))
         End Using
     End Sub
 
+    ' A service work order RN-8 with two parts and their warranties, saved as the goods screens save one: its table print
+    ' lists both parts, the warranty left out when not asked for.
     <Fact>
     Public Sub RMRadniNalogServisiranjaTABShowsTheServiceOrderTable()
-        Dim dt As DataTable = Tabela("RNServisa", "RMS_SIFRA", "ART_NAZIV", "GARANCIJA", "RMZ_DOK").Tables(0)
-        service.ReplyHeaders("Report_RadniNaloziServisa") = Element("DT", dt)
-        service.Replies("Report_RadniNaloziServisa") = "<ResponseDT xmlns=""" & Tempuri & """><Odgovor></Odgovor></ResponseDT>"
-        Using r As New RMRadniNalogServisiranjaTAB(8, False, False)
+        StandIn()
+        Dim nalog = Dokument(New classRMZag With {.P02_RMZ_SKLADISTE = 1, .P03_RMZ_DOK = "RN-8", .P04_RMZ_DATDOK = Today}, "RMS_SIFRA,RMS_GARANCIJA", {"D1", "12"}, {"D2", "24"})
+        Using r As New RMRadniNalogServisiranjaTAB(nalog, False, False)
             Dim rn As DataTable = CType(r.DataSource, DataSet).Tables("RNServisa")
-            Assert.Equal(2, rn.Rows.Count)
+            Assert.Equal({"D1", "D2"}, rn.Rows.Cast(Of DataRow)().Select(Function(x) CStr(x("RMS_SIFRA"))).ToArray())
             Assert.Equal("", rn.Rows(0)("GARANCIJA"))
+            Assert.Equal("RN-8", r.txtSubTitle.Text)
         End Using
     End Sub
 
@@ -444,37 +500,42 @@ Public Class ScreensBTests
         End Using
     End Sub
 
+    ' Two invoices of buyer K-5 in warehouse 3 in January (net 100 and 50, tax 17 and 8.50) saved: posted as one collective
+    ' invoice on order 10-0001 through a transit account, the order debits the buyer's account and credits the transit
+    ' account with their gross.
     <Fact>
     Public Sub RMZbirneFaktureKnjiziFormPostsTheCollectiveInvoice()
-        Odgovor("FakturaZbirna_Knjizi", "")
+        StandIn()
+        For Each faktura In {({"F-1", 100D, 17D}), ({"F-2", 50D, 8.5D})}
+            Dokument(New classRMZag With {.P02_RMZ_SKLADISTE = 3, .P09_RMZ_VD = 21, .P03_RMZ_DOK = CStr(faktura(0)), .P04_RMZ_DATDOK = New Date(2025, 1, 10), .P13_RMZ_PARTNER = "K-5"},
+                     "RMS_SIFRA,RMS_IZLAZVPV,RMS_IZLAZPOREZV", {"A1", faktura(1), faktura(2)})
+        Next
         Using f As New RMZbirneFaktureKnjiziForm With {.myKupac = "K-5", .myNizSkladista = "3", .myodDat = New Date(2025, 1, 1), .mydoDat = New Date(2025, 1, 31)}
-            f.txtNalog.Text = "0001"
+            f.lueVN.EditValue = "10" : f.txtNalog.Text = "0001" : f.dtDatNalog.DateTime = New Date(2025, 1, 31)
+            f.txtKontoKupca.Text = "2110" : f.txtKontoPrelazni.Text = "2190"
             Assert.Equal("", f.Knjizi())
-            Assert.Contains("<Partner>K-5</Partner>", service.LastBody)
-            Assert.Contains("<Nalog>0001</Nalog>", service.LastBody)
         End Using
+        Dim iznos = Function(r As DataRow, k As String) CDec(r(k)).ToString("0.00", Globalization.CultureInfo.InvariantCulture)
+        Assert.Equal({"2110|175.50|0.00", "2190|0.00|175.50"}, classGKDnevni.PopulateGrid("10", "0001", 2025S, 0).Rows.Cast(Of DataRow)().
+                     Select(Function(r) r("GKM_KONTO") & "|" & iznos(r, "GKM_DUGUJE") & "|" & iznos(r, "GKM_POTRAZUJE")).OrderBy(Function(x) x).ToArray())
     End Sub
 
+    ' An action saved in warehouse 3 and one in 5: warehouse 5's list shows its own.
     <Fact>
     Public Sub SkladAkcijeFormShowsTheActionsOfItsWarehouse()
-        Dim ds As New DataSet("NewDataSet")
-        Dim dt As DataTable = ds.Tables.Add("tblSkladAkcije")
-        dt.Columns.Add("SA_ID", GetType(Integer))
-        dt.Columns.Add("SA_SKLADISTE", GetType(Integer))
-        dt.Rows.Add(1, 3)
-        dt.Rows.Add(2, 5)
-        Dim zip As New MemoryStream
-        Using z As New ZipOutputStream(zip)
-            z.IsStreamOwner = False
-            z.PutNextEntry(New ZipEntry("tblSkladAkcije.xml"))
-            ds.WriteXml(z, XmlWriteMode.WriteSchema)
-            z.CloseEntry()
-        End Using
-        Odgovor("Refresh_SkladAkcije", Convert.ToBase64String(zip.ToArray()), "<sMessage></sMessage>")
+        StandIn()
+        Dim ids As New List(Of Integer)
+        For Each skladiste In {3, 5}
+            Using f As New SkladAkcijeForm With {.mySkladiste = skladiste}
+                f.PopulateGrid()
+                Klik(f.btnNovi)
+                Assert.Equal(1, f.Snimi())
+                ids.Add(CInt(f.dtAkcije.Rows(0)("SKA_ID")))
+            End Using
+        Next
         Using f As New SkladAkcijeForm With {.mySkladiste = 5}
             f.PopulateGrid()
-            Assert.Equal(1, f.dtAkcije.Rows.Count)
-            Assert.Equal(2, f.dtAkcije.Rows(0)("SA_ID"))
+            Assert.Equal(ids(1), CInt(f.dtAkcije.Rows.Cast(Of DataRow)().Single()("SKA_ID")))
         End Using
     End Sub
 

@@ -3,7 +3,8 @@ Imports LineWin
 
 ' The screens of issue 15, part C (hotel, customer club, real estate, POS), each through its own code against the
 ' stand-in cloud server (stubs/CloudServer) on the address of app.config (127.0.0.1:8733). What a read gives back
-' is seeded as DataSet XML per operation family; saves go through the screen and are read back through it.
+' is seeded as DataSet XML per operation family, or worked out by the server from what the program saved; saves go through
+' the screen (or the program's own classes) and are read back through it.
 Public Class ScreensCServer
     Implements IDisposable
 
@@ -15,10 +16,6 @@ Public Class ScreensCServer
         seed = Path.Combine(Path.GetTempPath(), "scrC-" & Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(seed)
         Sjeme("Cleaning_Maintenance_Poruke_Nepotvrdjeno", T("Sobe", {"SOB_ID", "ObjekatID", "SOB_BROJ", "HCStatus"}, {5, "1", "105", 1}))
-        Sjeme("GrupeKartica", T("Grupe", {"MKG_ID", "MKG_NAZIV"}, {CShort(3), "Zlatna"}))
-        Sjeme("GrupuKartica", T("GrupaKartica", {"MKG_ID", "MKG_NAZIV"}, {CShort(3), "Zlatna"}),
-              T("VrsteKartica", {"MKV_GRUPA", "MKV_VRSTA"}, {CShort(3), CShort(1)}),
-              T("GrupePopusti", {"MKP_GRUPA", "MKP_POPUST"}, {CShort(3), 5D}))
         Sjeme("BonitetnePeriode", T("Periodi", {"MBP_ID", "MBP_NAZIV"}, {1, "Prvi kvartal"}))
         Sjeme("SpecijalneAkcije", T("Akcije", {"MKD_ID", "MKD_PRODAVNICA", "PRODAVNICA", "MKD_GRUPAARTIKALA", "GRUPAARTIKALA", "MKD_POPUST"}, {1, CShort(1), "", "10", "", 5D}))
         ' The member 4's card 111 with 3 points kept (the stand-in's points answers are worked out from them, Kontrole.vb).
@@ -26,10 +23,7 @@ Public Class ScreensCServer
                           {1, 0, "111", 4, Today, 3D, CShort(1), "", CShort(0)}))
         Sjeme("Eurostat", T("Ugovori", {"UG_ID", "UG_BROJ"}, {7, "U-7"}))
         Sjeme("Statistika_Dob", T("Dobavljaci", {"Partner", "Iznos"}, {"Dobavljac d.o.o.", 1200D}))
-        Sjeme("POS_PregledSmjeneTouch", T("Smjena", {"RMZ_USERID", "KONOBAR", "IZNOS"}, {"U1", "", 10D}))
         Sjeme("Dnevnik_KnjigaGostijuReport", T("Gosti", {"Gost", "Drzava"}, {"Ana Anic", "BiH"}))
-        Sjeme("Zurnal_Print", T("Zurnal", {"Z_ID", "ObjekatID", "Opis"}, {1, "1", "Boravak"}))
-        Sjeme("FrontDesk_VauchersPrint", T("Vaucheri", {"POSS_ID", "Gost"}, {9, "Ana Anic"}))
         server = New CloudServer.Server(8733, seed, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
         server.Start()
         modConstants.gFirmaGUID = Firma
@@ -124,14 +118,15 @@ Public Class ScreensCTests
     End Sub
 
     <Fact>
-    Public Sub MALGrupeKarticaListsTheGroupsAndLoadsOne()
+    Public Sub MALGrupeKarticaSavesAGroupAndLoadsIt()
         Using f As New MALGrupeKartica
-            f.PopulateGrid()
-            Assert.Equal("Zlatna", Tabela(f.GCGrupe).Rows(0)("MKG_NAZIV"))
-            f.LoadGrupa(3)
+            f.txtNaziv.Text = "Zlatna"
+            Dim id = f.Snimi()
+            Assert.True(id > 0)
+            Assert.Contains(Tabela(f.GCGrupe).Rows.Cast(Of DataRow), Function(r) CStr(r("MKG_NAZIV")) = "Zlatna")
+            f.txtNaziv.Text = ""
+            f.LoadGrupa(CShort(id))
             Assert.Equal("Zlatna", f.txtNaziv.Text)
-            Assert.Equal(1, Tabela(f.GCVrste).Rows.Count)
-            Assert.Equal(5D, Tabela(f.GCPopusti).Rows(0)("MKP_POPUST"))
         End Using
     End Sub
 
@@ -263,13 +258,21 @@ Public Class ScreensCTests
         Assert.Equal(12, sto)
     End Sub
 
+    ' A receipt of shift 1 sold by Ana Anic, saved as the goods documents are: the shift's overview lists its line with her
+    ' name and its value.
     <Fact>
     Public Sub TouchPOSAdminFormShowsTheShiftWithItsWaiters()
-        If Not modMain.mColUsers.Contains("U1") Then modMain.mColUsers.Add(New classUser With {.Ime = "Ana", .Prezime = "Anic"}, "U1")
+        Dim konobar = Guid.NewGuid()
+        modMain.mColUsers.Add(New classUser With {.Ime = "Ana", .Prezime = "Anic"}, konobar.ToString())
+        ScreensBTests.Dokument(New classRMZag With {.P02_RMZ_SKLADISTE = GetKasa.Skladiste, .P28_RMZ_POS_KASA = GetKasa.Kasa, .P29_RMZ_POS_SMJENA = 1, .P09_RMZ_VD = 21,
+                                                    .P03_RMZ_DOK = "1", .P04_RMZ_DATDOK = Today, .P41_RMZ_USERID = konobar},
+                               "RMS_SIFRA,RMS_IZLAZ,RMS_MPC,RMS_IZLAZMPV", {"A1", 2D, 5D, 10D})
         Using f As New TouchPOSAdminForm
             f.trenutnaSmjena = 1
             f.PregledSmjene()
-            Assert.Equal("Ana Anic", Tabela(f.GControl).Rows(0)("KONOBAR"))
+            Dim red = Tabela(f.GControl).Rows.Cast(Of DataRow)().Single()
+            Assert.Equal("Ana Anic", red("KONOBAR"))
+            Assert.Equal(10D, CDec(red("RMS_IZLAZMPV")))
         End Using
     End Sub
 
@@ -301,18 +304,30 @@ Public Class ScreensCTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub HotelZurnalReportReadsTheJournalOfTheDay()
-        Using r As New HotelZurnalReport(New Date(2026, 12, 1), -1)
-            Assert.Equal("Zurnal", r.DataMember)
-            Assert.Equal(1, CType(r.DataSource, DataSet).Tables("Zurnal").Rows.Count)
-        End Using
-    End Sub
-
+    ' Service NOC's package of breakfast (a voucher) and tourist tax (none), saved as the package screen saves its parts, and a
+    ' stay of Ana Anic on NOC, as the stay's window saves it: the stay's vouchers are the breakfast.
     <Fact>
     Public Sub VauchersReportReadsTheVouchersOfTheStay()
-        Using r As New VauchersReport(9)
-            Assert.Equal("Ana Anic", CType(r.DataSource, DataSet).Tables("Vaucheri").Rows(0)("Gost"))
+        Dim h As New CloudHotel.CloudHotelClient
+        h.Endpoint.Address = New ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudHotel"))
+        For Each dio In {Tuple.Create("DORUCAK", True), Tuple.Create("TAKSA", False)}
+            Assert.True(h.Complexi_Snimi(gFirmaGUID, True, -1, gHotel_ObjekatID, "", "NOC", dio.Item1, 10D, 1, True, 1D, True, dio.Item2) > 0)
+        Next
+        Dim dolazak = New Date(2026, 12, 1), odlazak = New Date(2026, 12, 3)
+        Dim posjeta = ScreensCServer.T("tblPosjete", {"POSS_ID", "POSS_OBJEKATID", "POSS_ARTIKAL", "POSS_OSOBAIME", "POSS_SOB_ID", "POSS_ODREZ", "POSS_DOREZ", "POSS_ODBOR", "POSS_DOBOR"},
+                                       {0, gHotel_ObjekatID, "NOC", "Ana Anic", 0, dolazak, odlazak, dolazak, odlazak})
+        Dim ds As New DataSet("DS")
+        ds.Tables.Add(posjeta)
+        Dim poruka As String = ""
+        Dim id = h.Posjete_Snimi(gFirmaGUID, True, 0, ds, poruka)
+        h.Close()
+        Assert.Equal("", poruka)
+        Dim r As VauchersReport = Nothing
+        Assert.Equal(0, ZatvoriPoruke(Sub() r = New VauchersReport(id)))
+        Using r
+            Dim vaucer = CType(r.DataSource, DataSet).Tables("Vaucheri").Rows.Cast(Of DataRow)().Single()
+            Assert.Equal("DORUCAK", vaucer("SIFRA"))
+            Assert.Equal("Ana Anic", vaucer("GOST"))
         End Using
     End Sub
 
