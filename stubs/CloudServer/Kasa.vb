@@ -22,7 +22,6 @@
 '   rows, with their public revenues' accounts, into the kept Drzave, Kantoni, Gradovi by id).
 ' - The server's clock (CloudCommon GetSQLDate), a to-do's delete (CloudCommon ToDo_Snimi with iNacin 3) and the dashboard's
 '   to-dos (CloudDashboard Dashboard_ToDoList: the user's, as ToDo_List reads them).
-' A read whose own family is kept (a seed of its own) is answered from it, as any other read.
 Partial Public Class Store
 
     Private Shared ReadOnly KasaOperacije As String() = {"GetSQLDate", "SyncDocuments", "PrenesiBodove", "ToDo_Snimi", "POS_PregledSmjeneTouch", "POS_PrometSmjene_DOS",
@@ -33,13 +32,6 @@ Partial Public Class Store
     ''' <summary>The answer of an operation of this part, or Nothing for any other operation.</summary>
     Private Function Kasa(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
         If Not KasaOperacije.Contains(op.Name) Then Return Nothing
-        ' A read whose own family is kept (a seed of its own) is answered from it as any other read (Store.vb).
-        Dim vlastita As String = Nothing
-        If Razlozi(op.Name, vlastita) = VrstaOperacije.Citanje Then
-            SyncLock _lock
-                If Kept(firma, vlastita, False) IsNot Nothing Then Return Nothing
-            End SyncLock
-        End If
         Dim v = Function(k As String) As Object
                     Dim x As Object = Nothing
                     ulaz.TryGetValue(k, x)

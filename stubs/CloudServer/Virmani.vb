@@ -38,8 +38,6 @@ Partial Public Class Store
         Dim gotovo = New Dictionary(Of String, Object) From {{"", ""}}
         Select Case op.Name
             Case "Virmani_Print"
-                ' A seed of the print's own family (ScreensATests) is answered as any read.
-                If Kept(firma, "Virmani_Print", False) IsNot Nothing Then Return Nothing
                 Return Procitano(op, ulaz, IspisVirmana(firma, Convert.ToString(ulaz("xNiz"))))
             Case "Virmani_KreiranjeIzPlata"
                 SyncLock _lock

@@ -3,9 +3,9 @@ Imports LineWin
 
 ' The screens of issue 15, part D (document manager, travel orders, vehicle service, CRM, tools, reports), each
 ' through its own code against the stand-in cloud server (stubs/CloudServer) on the address of app.config
-' (127.0.0.1:8733 by default). What a read gives back is seeded as DataSet XML per operation family; saves go through the
-' screen and are read back through it. The server listens on the port of the address the program calls
-' (modPomocneFunkcije.CloudBaseAddress).
+' (127.0.0.1:8733 by default). What a read gives back is seeded as DataSet XML per operation family, or worked out by the
+' server from what the program saved; saves go through the screen (or the program's own classes) and are read back
+' through it. The server listens on the port of the address the program calls (modPomocneFunkcije.CloudBaseAddress).
 Public Class ScreensDServer
     Implements IDisposable
 
@@ -18,18 +18,12 @@ Public Class ScreensDServer
         Directory.CreateDirectory(seed)
         Sjeme("ListByIndexTableByFolder", T("Dokumenti", {"ID", "Naziv", "Ekstenzija", "Opis", "Velicina"}, {1, "sken1", ".pdf", "Sken", 2048}))
         Sjeme("ListByIndexTable", T("Dokumenti", {"ID", "Naziv", "Ekstenzija", "Opis", "Velicina"}, {7, "ugovor", ".pdf", "Ugovor", 1024}))
-        Sjeme("PutniNalozi", T("PutniNalozi", {"PN_BROJ", "PN_DATUM", "PN_VOZAC", "PN_ZVANJE", "PN_RADI", "PN_U", "PN_PRAVAC", "PN_UMJESTO", "PN_TRAJANJE", "PN_AKONTACIJA", "PN_TROSKOVI"},
-              {"0001/2026", New Date(2026, 12, 1), "Ana Anic", "ekonomist", "sastanak", "Mostar", "Sarajevo-Mostar", "", "1 dan", "50", "firma"}))
-        Sjeme("PutniVozila", T("PutniVozila", {"PV_BROJ", "PV_DATUM", "PV_VOZAC", "PV_VOZAC2", "PV_RELACIJA", "PV_VOZILO", "PV_SJEDISTA", "PV_REGISTRACIJA"},
-              {"0001/2026", New Date(2026, 12, 1), "Ana Anic", "", "Sarajevo-Tuzla", "Golf", "5", "A12-K-345"}))
         Sjeme("Nalozi_Zag", T("Zaglavlja", {"SEZ_ID", "SEZ_BROJ", "SEZ_DATUM", "SEZ_PARTNERID", "KUPAC", "AUTO", "SEZ_VOZAC", "SERVISER"},
               {3, "RN-3", New Date(2026, 12, 2), "P-1", "Kupac d.o.o.", "Golf A12-K-345", "Ana Anic", "Majstor"}))
         Sjeme("Nalozi_Sta", T("Stavke", {"SES_ID", "SES_SIFRA", "ART_NAZIV", "ART_JM", "SES_KOL", "SES_SERBR", "VRSTASERVISA", "SES_IZDATNICA"},
               {11, "FILT-1", "Filter ulja", "kom", 1D, "", "1", "0"}))
         Sjeme("Fakture_OP_Manager", T("Otplate", {"FAKTURA", "DATUM", "KUPAC", "PRIMALAC", "DATDOSP", "BRRATE", "IZNOS", "DOSPJELO", "PLACENO", "RAZLIKA"},
               {"F-12", New Date(2026, 6, 1), "P-1", "Kupac d.o.o.", New Date(2026, 7, 1), 1, 600D, 100D, 50D, 50D}))
-        Sjeme("CRM_Artikal_Journal", T("Zurnal", {"Sifra", "Datum", "Dokument"}, {"A-1", New Date(2026, 11, 3), "Ponuda 7"}))
-        Sjeme("GridManagerIsporukaByte", T("Isporuke", {"RMZ_ID", "RMZ_DOK", "RMZ_ISPORUKA_STATUS"}, {21, "OTP-21", CShort(1)}))
         Sjeme("GridPomocneEvidencije", T("Evidencije", {"SerBr", "Sifra", "Datum"}, {"SN-100", "A-1", New Date(2026, 10, 1)}))
         Sjeme("SQLExportPivot_Procedure", T("Procedure", {"NAME", "FNAME"}, {"us_Prodaja", "Prodaja po grupama"}),
               T("Parametri", {"sp_name", "p_name", "p_type", "p_value"}, {"us_Prodaja", "@Godina", "INT", ""}))
@@ -125,11 +119,14 @@ Public Class ScreensDTests
         Using f As New PutniNaloziForm
             f.PopulateGrid()
             f.Novi()
-            f.txtPN_BROJ.Text = "0002/2026" : f.dePN_DATUM.EditValue = New Date(2026, 12, 5)
+            ' The number the screen offers: the year's first.
+            Dim broj = f.txtPN_BROJ.Text
+            Assert.Equal("0001/" & Today.Year, broj)
+            f.dePN_DATUM.EditValue = New Date(2026, 12, 5)
             f.txtPN_VOZAC.Text = "Edo Edic" : f.txtPN_U.Text = "Banja Luka"
             Assert.True(f.Snimi())
             f.PopulateGrid()
-            Assert.Contains(Tabela(f.GControl).Rows.Cast(Of DataRow), Function(r) CStr(r("PN_BROJ")) = "0002/2026" AndAlso CStr(r("PN_U")) = "Banja Luka")
+            Assert.Contains(Tabela(f.GControl).Rows.Cast(Of DataRow), Function(r) CStr(r("PN_BROJ")) = broj AndAlso CStr(r("PN_U")) = "Banja Luka")
         End Using
     End Sub
 
@@ -138,11 +135,14 @@ Public Class ScreensDTests
         Using f As New PutniVozilaForm
             f.PopulateGrid()
             f.Novi()
-            f.txtPV_BROJ.Text = "0002/2026" : f.dePV_DATUM.EditValue = New Date(2026, 12, 5)
+            ' The number the screen offers: the year's first.
+            Dim broj = f.txtPV_BROJ.Text
+            Assert.Equal("0001/" & Today.Year, broj)
+            f.dePV_DATUM.EditValue = New Date(2026, 12, 5)
             f.txtPV_VOZAC.Text = "Edo Edic" : f.txtPV_RELACIJA.Text = "Sarajevo-Zenica"
             Assert.True(f.Snimi())
             f.PopulateGrid()
-            Assert.Contains(Tabela(f.GControl).Rows.Cast(Of DataRow), Function(r) CStr(r("PV_BROJ")) = "0002/2026" AndAlso CStr(r("PV_RELACIJA")) = "Sarajevo-Zenica")
+            Assert.Contains(Tabela(f.GControl).Rows.Cast(Of DataRow), Function(r) CStr(r("PV_BROJ")) = broj AndAlso CStr(r("PV_RELACIJA")) = "Sarajevo-Zenica")
         End Using
     End Sub
 
@@ -174,11 +174,15 @@ Public Class ScreensDTests
         End Using
     End Sub
 
+    ' A November invoice F-7 of 3 of A-1, saved as the goods documents are: the article's journal lists it.
     <Fact>
     Public Sub CRMArtikalFormShowsTheJournalOfTheArticle()
+        ScreensBTests.Dokument(New classRMZag With {.P02_RMZ_SKLADISTE = 1, .P09_RMZ_VD = 21, .P03_RMZ_DOK = "F-7", .P04_RMZ_DATDOK = New Date(2026, 11, 3), .P13_RMZ_PARTNER = "P-1"},
+                               "RMS_SIFRA,RMS_IZLAZ", {"A-1", 3D})
         Using f As New CRMArtikalForm
-            Dim dt = f.Prikazi("A-1")
-            Assert.Equal("Ponuda 7", dt.Rows(0)("Dokument"))
+            Dim red = f.Prikazi("A-1").Rows.Cast(Of DataRow)().Single()
+            Assert.Equal("F-7", red("DOK"))
+            Assert.Equal(3D, CDec(red("IZLAZ")))
         End Using
     End Sub
 
@@ -192,11 +196,14 @@ Public Class ScreensDTests
         End Using
     End Sub
 
+    ' A December invoice OTP-21 saved as the goods documents are: the delivery manager lists it in its month.
     <Fact>
     Public Sub MenadzerIsporukaFormShowsTheDeliveriesOfTheMonth()
+        ScreensBTests.Dokument(New classRMZag With {.P02_RMZ_SKLADISTE = 1, .P09_RMZ_VD = 21, .P03_RMZ_DOK = "OTP-21", .P04_RMZ_DATDOK = New Date(2026, 12, 2), .P13_RMZ_PARTNER = "P-1", .P43_RMZ_ISPORUKA_STATUS = 1}, "")
         Using f As New MenadzerIsporukaForm
-            Dim dt = f.Prikazi(2026, 12, "", "", 0)
-            Assert.Equal("OTP-21", dt.Rows(0)("RMZ_DOK"))
+            Dim red = f.Prikazi(2026, 12, "", "", 0).Rows.Cast(Of DataRow)().Single()
+            Assert.Equal("OTP-21", red("RMZ_DOK"))
+            Assert.Equal(1, CInt(red("RMZ_ISPORUKA_STATUS")))
         End Using
     End Sub
 
