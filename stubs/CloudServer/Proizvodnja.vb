@@ -34,8 +34,16 @@
 
 Partial Public Class Store
 
+    ' The operations this part answers. Any other one leaves before the goods documents are read (their family made and
+    ' its tables' columns looked up over every loaded assembly, under the lock), which made every later part's operation
+    ' slower: a journal line's save (SnimiStavku_Stalna) then ended after the journal's read that the screen sends after it.
+    Private Shared ReadOnly ProizvodnjaOperacije As String() = {"DaLiRadniNalogSaOvimBrojemVecPostoji", "Report_Normativ", "Report_Normativ_IzRadnogNaloga",
+        "NormativStavke_ImportExcel_Novi", "Report_RadniNaloziServisa", "Report_HistorijaVozila", "RN_ProvjeraMaterijalaPoDokumentu",
+        "PopulateGridRNServisaZaServise", "PopulateGridRNZaServise", "Fakture_ImportServis", "Report_ProizvedeniArtikli"}
+
     ''' <summary>The answer of an operation of this part, or Nothing for any other operation.</summary>
     Private Function Proizvodnja(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        If Not ProizvodnjaOperacije.Contains(op.Name) Then Return Nothing
         Dim v = Function(k As String) If(ulaz.ContainsKey(k), ulaz(k), Nothing)
         Dim s = Function(x As Object) Convert.ToString(x)
         Dim broj = Function(r As DataRow, k As String) If(r Is Nothing OrElse Not r.Table.Columns.Contains(k) OrElse IsDBNull(r(k)), 0D, Convert.ToDecimal(r(k)))
