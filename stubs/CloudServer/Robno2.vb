@@ -41,8 +41,6 @@ Partial Public Class Store
                  "Prijenosnice_PravljenjeOdInventure", "Kalkulacije_ImportDS_Excel_Simple", "ImportKalkulacija_CloudFaktura", "Kalkulacija_RasporedZavisnihTroskova",
                  "Nivelacije_ImportExcel", "KonsolidacijaPomocneEvidencije", "PopulateGridPomocneEvidencije", "ArtikalInfo_Datumi_ZaPripremniCjen",
                  "PomDok_OsvjezavanjeArtikala", "PomDok_RasporedKolicinaSaLagera"}.Contains(op.Name) Then Return Nothing
-        ' The records' list: a seed of its own family is answered as any other read (Store.vb).
-        If op.Name = "PopulateGridPomocneEvidencije" AndAlso Kept(firma, "GridPomocneEvidencije", False) IsNot Nothing Then Return Nothing
         Dim s = Function(o As Object) Convert.ToString(o)
         Dim v = Function(k As String) As Object
                     Dim x As Object = Nothing

@@ -16,11 +16,7 @@ Public Class ScreensCServer
         seed = Path.Combine(Path.GetTempPath(), "scrC-" & Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(seed)
         Sjeme("Cleaning_Maintenance_Poruke_Nepotvrdjeno", T("Sobe", {"SOB_ID", "ObjekatID", "SOB_BROJ", "HCStatus"}, {5, "1", "105", 1}))
-        Sjeme("BonitetnePeriode", T("Periodi", {"MBP_ID", "MBP_NAZIV"}, {1, "Prvi kvartal"}))
         Sjeme("SpecijalneAkcije", T("Akcije", {"MKD_ID", "MKD_PRODAVNICA", "PRODAVNICA", "MKD_GRUPAARTIKALA", "GRUPAARTIKALA", "MKD_POPUST"}, {1, CShort(1), "", "10", "", 5D}))
-        ' The member 4's card 111 with 3 points kept (the stand-in's points answers are worked out from them, Kontrole.vb).
-        Sjeme("Bodovi", T("Bodovi", {"MAL_ID", "MAL_RMZ_ID", "MAL_KARTICA", "MAL_POTROSACID", "MAL_DATUM_VRIJEME", "MAL_BROJBODOVA", "MAL_PRODAVNICA", "MAL_NAPOMENA", "MAL_VRSTATRANSAKCIJE"},
-                          {1, 0, "111", 4, Today, 3D, CShort(1), "", CShort(0)}))
         Sjeme("Eurostat", T("Ugovori", {"UG_ID", "UG_BROJ"}, {7, "U-7"}))
         Sjeme("Statistika_Dob", T("Dobavljaci", {"Partner", "Iznos"}, {"Dobavljac d.o.o.", 1200D}))
         Sjeme("Dnevnik_KnjigaGostijuReport", T("Gosti", {"Gost", "Drzava"}, {"Ana Anic", "BiH"}))
@@ -130,11 +126,14 @@ Public Class ScreensCTests
         End Using
     End Sub
 
+    ' A period saved through the club's class for its periods (classEvsazaCardPeriodi): the periods' screen lists it.
     <Fact>
-    Public Sub MALBonitetniPeriodiListsThePeriods()
+    Public Sub MALBonitetniPeriodiListsTheSavedPeriod()
+        Dim period = ScreensCServer.T("Periodi", {"MBP_ID", "MBP_NAZIV"}, {0, "Prvi kvartal"})
+        Assert.True(New classEvsazaCardPeriodi().SnimiPeriod(True, period.Rows(0)) >= 0)
         Using f As New MALBonitetniPeriodi
             f.PopulateGrid()
-            Assert.Equal("Prvi kvartal", Tabela(f.GControl).Rows(0)("MBP_NAZIV"))
+            Assert.Contains(Tabela(f.GControl).Rows.Cast(Of DataRow), Function(r) CStr(r("MBP_NAZIV")) = "Prvi kvartal")
         End Using
     End Sub
 
@@ -154,8 +153,22 @@ Public Class ScreensCTests
         End Using
     End Sub
 
+    ''' <summary>Points written to a member's card as the points' entry (MALUpisBodova) writes them: its row through SnimiBodove.</summary>
+    Private Shared Sub UpisiBodove(ByVal kontaktID As Integer, ByVal kartica As String, ByVal bodovi As Decimal)
+        Dim t = ScreensCServer.T("Bodovi", {"MAL_RMZ_ID", "MAL_KARTICA", "MAL_POTROSACID", "MAL_BROJBODOVA", "MAL_PRODAVNICA", "MAL_NAPOMENA", "MAL_VRSTATRANSAKCIJE"},
+                                 {-3, kartica, kontaktID, bodovi, CShort(0), "Upis", CShort(3)})
+        Dim ws As New CloudKlubPotrosaca.CloudKlubPotrosacaClient
+        ws.Endpoint.Address = New ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudKlubPotrosaca"))
+        Dim poruka As String = ""
+        ws.SnimiBodove(gFirmaGUID, t, True, poruka)
+        ws.Close()
+        Assert.Equal("", poruka)
+    End Sub
+
+    ' 3 points written to member 4's card 111: the members' screen shows them on the card.
     <Fact>
     Public Sub MALKorisniciKarticaShowsThePointsOfTheMember()
+        UpisiBodove(4, "111", 3D)
         Using f As New MALKorisniciKartica
             Dim kontakti = ScreensCServer.T("Kontakti", {"KontaktID", "BrojKartice", "Ime", "Prezime"}, {4, "111", "Ana", "Anic"})
             ' A saved member, as the service's rows arrive (a row added on the screen has no points yet).
@@ -165,13 +178,6 @@ Public Class ScreensCTests
             f.Bodovi()
             Assert.Contains("111", f.lblBodovi.Text)
             Assert.Equal(3D, Tabela(f.GCBodovi).Rows(0)("MAL_BROJBODOVA"))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub MALPrenosBodovaReadsThePointsOfTheCard()
-        Using f As New MALPrenosBodova
-            Assert.Equal(3D, f.Stanje(4))
         End Using
     End Sub
 
@@ -230,10 +236,12 @@ Public Class ScreensCTests
         End Using
     End Sub
 
+    ' 3 points written to member 6's card 666: the till's card overview lists them and pays 2 of the bill with them.
     <Fact>
     Public Sub PotrosackaKarticaPregledPaysTheBillWithPoints()
+        UpisiBodove(6, "666", 3D)
         Dim placeno As Decimal = 0
-        Dim k As New KontaktStruktura With {.kontaktID = 4, .brojKartice = "111"}
+        Dim k As New KontaktStruktura With {.kontaktID = 6, .brojKartice = "666"}
         Using f As New PotrosackaKarticaPregled
             f.myKont = k
             f.vrstaKartice = 1

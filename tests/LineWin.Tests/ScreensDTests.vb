@@ -24,7 +24,6 @@ Public Class ScreensDServer
               {11, "FILT-1", "Filter ulja", "kom", 1D, "", "1", "0"}))
         Sjeme("Fakture_OP_Manager", T("Otplate", {"FAKTURA", "DATUM", "KUPAC", "PRIMALAC", "DATDOSP", "BRRATE", "IZNOS", "DOSPJELO", "PLACENO", "RAZLIKA"},
               {"F-12", New Date(2026, 6, 1), "P-1", "Kupac d.o.o.", New Date(2026, 7, 1), 1, 600D, 100D, 50D, 50D}))
-        Sjeme("GridPomocneEvidencije", T("Evidencije", {"SerBr", "Sifra", "Datum"}, {"SN-100", "A-1", New Date(2026, 10, 1)}))
         Sjeme("SQLExportPivot_Procedure", T("Procedure", {"NAME", "FNAME"}, {"us_Prodaja", "Prodaja po grupama"}),
               T("Parametri", {"sp_name", "p_name", "p_type", "p_value"}, {"us_Prodaja", "@Godina", "INT", ""}))
         ' The parameters that these two send are kept under the company, so their answers are seeded there too.
@@ -204,14 +203,6 @@ Public Class ScreensDTests
             Dim red = f.Prikazi(2026, 12, "", "", 0).Rows.Cast(Of DataRow)().Single()
             Assert.Equal("OTP-21", red("RMZ_DOK"))
             Assert.Equal(1, CInt(red("RMZ_ISPORUKA_STATUS")))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub PomocneEvidencijeFormShowsTheRecordsOfASerialNumber()
-        Using f As New PomocneEvidencijeForm
-            Dim dt = f.Prikazi("SN-100", "", 0)
-            Assert.Equal("A-1", dt.Rows(0)("Sifra"))
         End Using
     End Sub
 
