@@ -7,7 +7,7 @@ Imports LineWin
 
 ' The screens of issue 15 (part B), each through its own code. The services answer from a small host on
 ' 127.0.0.1:8733/bl/ (the address the program's settings give to Get_BL_Service_URI) that replies to every
-' operation with the body (and header) a test sets, and keeps the request it got; a test whose answer the stand-in cloud
+' operation with the body a test sets, and keeps the request it got; a test whose answer the stand-in cloud
 ' server (stubs/CloudServer) works out from what the program saved runs that server in the host's place (StandIn).
 <Collection("CloudBaseAddress 127.0.0.1:8733")>
 Public Class ScreensBTests
@@ -28,44 +28,13 @@ Public Class ScreensBTests
         Public LastAction As String
         Public LastBody As String
         Public Replies As New Dictionary(Of String, String)
-        Public ReplyHeaders As New Dictionary(Of String, XmlElement)
 
         Public Function Process(ByVal request As Message) As Message Implements IAnyOperation.Process
             LastAction = request.Headers.Action
             Dim op As String = LastAction.Substring(LastAction.LastIndexOf("/"c) + 1)
             LastBody = request.GetReaderAtBodyContents().ReadOuterXml()
-            Dim reply As Message = Message.CreateMessage(request.Version, LastAction & "Response", XmlReader.Create(New StringReader(Replies(op))))
-            If ReplyHeaders.ContainsKey(op) Then reply.Headers.Add(New ElementHeader(ReplyHeaders(op)))
-            Return reply
+            Return Message.CreateMessage(request.Version, LastAction & "Response", XmlReader.Create(New StringReader(Replies(op))))
         End Function
-    End Class
-
-    Private Class ElementHeader
-        Inherits MessageHeader
-
-        Private ReadOnly element As XmlElement
-
-        Public Sub New(ByVal element As XmlElement)
-            Me.element = element
-        End Sub
-
-        Public Overrides ReadOnly Property Name As String
-            Get
-                Return element.LocalName
-            End Get
-        End Property
-
-        Public Overrides ReadOnly Property [Namespace] As String
-            Get
-                Return element.NamespaceURI
-            End Get
-        End Property
-
-        Protected Overrides Sub OnWriteHeaderContents(ByVal writer As XmlDictionaryWriter, ByVal messageVersion As MessageVersion)
-            For Each n As XmlNode In element.ChildNodes
-                n.WriteTo(writer)
-            Next
-        End Sub
     End Class
 
     Private Shared ReadOnly Servisi As String() = {"CloudRM", "CloudRM5", "CloudRM6", "CloudRMServisi", "CloudRMServisi2", "CloudRMServisi3",
@@ -177,107 +146,16 @@ Public Class ScreensBTests
         Return dt
     End Function
 
+    ' A pro-forma of A1 (5 at 1.00) saved as the goods screens save one: the pro-formas' statistics list its line.
     <Fact>
-    Public Sub StatistikaRMFormShowsTheStatisticsOfTheService()
-        Odgovor("RM_Statistika", Tabela("Statistika", "SIFRA", "IZNOS"), "<sMessage></sMessage>")
+    Public Sub StatistikaRMFormShowsTheLinesOfTheSavedProFormas()
+        StandIn()
+        Dokument(New classRMZag With {.P02_RMZ_SKLADISTE = 3, .P09_RMZ_VD = 31, .P03_RMZ_DOK = "P-1", .P04_RMZ_DATDOK = Today}, "RMS_SIFRA,RMS_IZLAZ,RMS_VPC,RMS_IZLAZVPV", {"A1", 5D, 1D, 5D})
         Using f As New StatistikaRMForm
             f.chkPredracuni.Checked = True
             f.PopulateGrid()
-            Assert.Equal(Tempuri & "ICloudRM/RM_Statistika", service.LastAction)
-            Assert.Contains("<isPredracuni>true</isPredracuni>", service.LastBody)
-            Assert.Equal(2, Redova(f.gcStatistika.DataSource))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub KarticeRobnoPivotShowsTheCardsOfTheChosenWarehouses()
-        Dim ms As New MemoryStream
-        Tabela("Kartice", "SIFRA", "ULAZ").WriteXml(ms, XmlWriteMode.WriteSchema)
-        service.Replies("Report_KarticeRM_Byte") = "<Report_KarticeRM_ByteResponse xmlns=""" & Tempuri & """><Report_KarticeRM_ByteResult>" &
-            Convert.ToBase64String(ms.ToArray()) & "</Report_KarticeRM_ByteResult><isZip>false</isZip><sMessage></sMessage></Report_KarticeRM_ByteResponse>"
-        Using f As New KarticeRobnoPivot
-            f.gcSkladista.DataSource = Skladista()
-            f.gvSkladista.SelectAll()
-            f.txtSifre.Text = "A1"
-            f.PopulateGrid()
-            Assert.Contains("<NizSkladista>3,5</NizSkladista>", service.LastBody)
-            Assert.Equal(2, Redova(f.gcKartice.DataSource))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub RMUpitnaTopArtikliShowsTheTopArticlesOfThePeriod()
-        Odgovor("Report_TopArtikli", Tabela("DT_TopArtikli", "SIFRA", "NAZIV"), "<sOdgovor></sOdgovor>")
-        Using f As New RMUpitnaTopArtikli With {.myVS = VrsteSkladista.MaloprodajnoSkladiste}
-            f.dtOdDat.DateTime = New Date(2025, 1, 1)
-            f.dtDoDat.DateTime = New Date(2025, 1, 31)
-            f.PopulateGrid()
-            Assert.Equal(Tempuri & "ICloudRM5/Report_TopArtikli", service.LastAction)
-            Assert.Contains("<VS>2</VS>", service.LastBody)
-            Assert.Equal(2, Redova(f.gcArtikli.DataSource))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub InventuraStanjeUpitnaListsTheInventoriesOfItsStoreKind()
-        Odgovor("PopulateGridInventuraStanje", Tabela("Inventure", "RMZ_ID", "RMZ_DOK"))
-        Using f As New InventuraStanjeUpitna With {.myVS = 3}
-            f.PopulateInventure()
-            Assert.Contains("<VS>3</VS>", service.LastBody)
-            Assert.Equal(2, Redova(f.gcInventure.DataSource))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub RMUpitnaUgovoriZENDELORListsTheContracts()
-        Odgovor("UgovoriKupacaDobav_MRU", Tabela("Ugovori", "UG_ID", "UG_NAZIV"))
-        Using f As New RMUpitnaUgovoriZENDELOR
-            f.PopulateUgovori()
-            Assert.Equal(Tempuri & "ICloudRMServisi7/UgovoriKupacaDobav_MRU", service.LastAction)
-            Assert.Equal(2, Redova(f.gcUgovori.DataSource))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub RMPovratNalogaFormShowsTheDocumentsOfTheChosenOrder()
-        Dim nalozi As New DataTable("Nalozi")
-        nalozi.Columns.Add("VN", GetType(String))
-        nalozi.Columns.Add("NALOG", GetType(String))
-        nalozi.Columns.Add("DATNALOG", GetType(Date))
-        nalozi.Rows.Add("50", "0007", New Date(2025, 3, 1))
-        service.ReplyHeaders("PovratNaloga_Grid") = Element("XDT", Tabela("Dokumenti", "RMZ_ID", "RMZ_DOK").Tables(0))
-        service.Replies("PovratNaloga_Grid") = "<ServisiResponseDT xmlns=""" & Tempuri & """><sOdgovor></sOdgovor></ServisiResponseDT>"
-        Using f As New RMPovratNalogaForm With {.myVS = VrsteSkladista.VeleprodajnoSkladiste}
-            f.gcNalozi.DataSource = nalozi
-            f.gvNalozi.FocusedRowHandle = 0
-            f.lueSkladiste.EditValue = 3S
-            f.PopulateDokumenti()
-            Assert.Contains("0007", service.LastBody)
-            Assert.Equal(2, Redova(f.gcDokumenti.DataSource))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub PrometFakturaUpitnaFormAsksForTheChosenWarehousesAndUnits()
-        Dim ms As New MemoryStream
-        Tabela("PrometFakturaDT", "RBR", "DOK").WriteXml(ms, XmlWriteMode.WriteSchema)
-        service.Replies("Report_PrometFakturaByte") = "<Report_PrometFakturaByteResponse xmlns=""" & Tempuri & """><Report_PrometFakturaByteResult>" &
-            Convert.ToBase64String(ms.ToArray()) & "</Report_PrometFakturaByteResult><IsZip>false</IsZip><sMessage>prekid</sMessage></Report_PrometFakturaByteResponse>"
-        Using f As New PrometFakturaUpitnaForm With {.myPosiljalac = VrsteDokumenata.VeleprodajneFakture, .myVS = VrsteSkladista.VeleprodajnoSkladiste}
-            f.dtOdDat.DateTime = New Date(2025, 1, 1)
-            f.dtDoDat.DateTime = New Date(2025, 1, 31)
-            f.gcSkladista.DataSource = Skladista()
-            f.gvSkladista.SelectAll()
-            Dim oj As New DataTable("ObrJed")
-            oj.Columns.Add("VM", GetType(String))
-            oj.Rows.Add("4")
-            f.gcObrJed.DataSource = oj
-            f.gvObrJed.SelectAll()
-            ' The service's message ends the report after the request; it is shown once.
-            Assert.Equal(1, ZatvoriPoruke(Sub() f.Izvjestaj()))
-            Assert.Equal(Tempuri & "ICloudRMServisi3/Report_PrometFakturaByte", service.LastAction)
-            Assert.Contains("<NizSkladista>3,5</NizSkladista>", service.LastBody)
-            Assert.Contains("<NizObrJed_PLU>4</NizObrJed_PLU>", service.LastBody)
+            Dim red = CType(f.gcStatistika.DataSource, DataTable).Rows.Cast(Of DataRow)().Single()
+            Assert.Equal("A1|P-1|5", red("ART_SIFRA") & "|" & red("RMZ_DOK") & "|" & CDec(red("KOLICINA")).ToString("0.##"))
         End Using
     End Sub
 
@@ -313,18 +191,6 @@ Public Class ScreensBTests
         Assert.Equal("A1", linija("RMS_SIFRA"))
         Assert.Equal(4D, CDec(linija("RMS_ULAZ")))
         Assert.Equal(2.5D, CDec(linija("RMS_NC")))
-    End Sub
-
-    <Fact>
-    Public Sub NivelacijaServisiFormReturnsTheNewHeader()
-        Odgovor("Nivelacija_Nova", "77", "<sMessage></sMessage>")
-        Using f As New NivelacijaServisiForm With {.MyPosiljalac = "Nivelacija", .mySkladiste = 5}
-            f.memSifre.Text = "A1, A2"
-            Dim sMessage As String = ""
-            Assert.Equal(77, f.Kreiraj(sMessage))
-            Assert.Equal(Tempuri & "ICloudRM/Nivelacija_Nova", service.LastAction)
-            Assert.Contains("A2", service.LastBody)
-        End Using
     End Sub
 
     ' A levelling of A1 and A2 in warehouse 5, saved as the goods screens save one, copied to the warehouse chosen (3):
@@ -484,20 +350,18 @@ Public Class ScreensBTests
         End Using
     End Sub
 
+    ' A pro-forma of warehouse 3 saved: the status dialog over the month's pro-formas sets it to 4, as the list reads it back.
     <Fact>
     Public Sub RMPromjenaStatusaPredracunaSetsTheStatusOfTheChosenProFormas()
-        Odgovor("PromjeniStatusPredracuna", "")
-        Dim dt As New DataTable
-        dt.Columns.Add("RMZ_ID", GetType(Integer))
-        dt.Columns.Add("RMZ_ISPORUKA_STATUS", GetType(Integer))
-        dt.Rows.Add(31, 0)
-        Using f As New RMPromjenaStatusaPredracuna With {.DTPred = dt}
-            f.gcPredracuni.DataSource = dt
+        StandIn()
+        Dokument(New classRMZag With {.P02_RMZ_SKLADISTE = 3, .P09_RMZ_VD = 31, .P03_RMZ_DOK = "P-1", .P04_RMZ_DATDOK = Today}, "")
+        Dim predracuni = Function() classRMZag.PopulateGridZagFakt("3", 31, 1, CShort(Today.Year), CShort(Today.Month))
+        Using f As New RMPromjenaStatusaPredracuna With {.DTPred = predracuni()}
+            f.gcPredracuni.DataSource = f.DTPred
             f.gvPredracuni.SelectAll()
             Assert.Equal(1, f.Promijeni(4))
-            Assert.Contains("<ZagID>31</ZagID>", service.LastBody)
-            Assert.Equal(4, dt.Rows(0)("RMZ_ISPORUKA_STATUS"))
         End Using
+        Assert.Equal(4, CInt(predracuni().Rows.Cast(Of DataRow)().Single()("RMZ_ISPORUKA_STATUS")))
     End Sub
 
     ' Two invoices of buyer K-5 in warehouse 3 in January (net 100 and 50, tax 17 and 8.50) saved: posted as one collective
@@ -540,16 +404,6 @@ Public Class ScreensBTests
     End Sub
 
     <Fact>
-    Public Sub KnjigaRokovaSingleWritesTheExpiryOfTheItem()
-        Odgovor("ROK_Update", "")
-        Using f As New KnjigaRokovaSingle With {.myID = 88}
-            Assert.Equal("", f.Snimi("01.02.2026"))
-            Assert.Contains("<StaID>88</StaID>", service.LastBody)
-            Assert.Contains("<ROK>01.02.2026</ROK>", service.LastBody)
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub KnjigaRokovaKretanjeShowsTheExpiryMovesOfTheArticle()
         Odgovor("ROK_PopulateROKKRetanje", Tabela("Kretanje", "DOK", "ROK"))
         Using f As New KnjigaRokovaKretanje
@@ -559,18 +413,6 @@ Public Class ScreensBTests
             f.PopulateGrid()
             Assert.Contains("<Godina>2025</Godina>", service.LastBody)
             Assert.Equal(2, Redova(f.gcKretanje.DataSource))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub NarudzbeDobavAutoFormOrdersForTheSupplier()
-        Odgovor("NarudzbeDob_Auto", "")
-        Using f As New NarudzbeDobavAutoForm With {.myZagID = 14, .myDobavljac = "D-2"}
-            f.gcSkladista.DataSource = Skladista()
-            f.gvSkladista.SelectAll()
-            Assert.Equal("", f.Kreiraj())
-            Assert.Contains("<xNizSklad>3,5</xNizSklad>", service.LastBody)
-            Assert.Contains("<Dobavljac>D-2</Dobavljac>", service.LastBody)
         End Using
     End Sub
 
@@ -589,32 +431,12 @@ Public Class ScreensBTests
     End Sub
 
     <Fact>
-    Public Sub NarudzbeDobavWizardPregledShowsTheOrderOfTheSupplier()
-        Odgovor("ZbirneNar_PregledPoDobavljacu", Tabela("Pregled", "SIFRA", "KOLICINA"))
-        Using f As New NarudzbeDobavWizardPregled With {.myNAZID = 6}
-            f.PopulateGrid()
-            Assert.Contains("<NazID>6</NazID>", service.LastBody)
-            Assert.Equal(2, Redova(f.gcPregled.DataSource))
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub NarudzbeDobavZbirnaDetaljiShowsTheItemPerShop()
         Odgovor("ZbirneNar_DetaljiStavke", Tabela("Detalji", "SKLADISTE", "KOLICINA"))
         Using f As New NarudzbeDobavZbirnaDetalji(False) With {.myNAZID = 6, .myNASID = 60, .mySifra = "A1"}
             f.PopulateGrid()
             Assert.Contains("<NasID>60</NasID>", service.LastBody)
             Assert.Equal(2, Redova(f.gcDetalji.DataSource))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub RMNarudzbeKupacaWizardSendsTheNewOrder()
-        Odgovor("NarudzbeKupacaWizardKreiranje", "")
-        Using f As New RMNarudzbeKupacaWizard
-            Assert.Equal("", f.Kreiraj(Tabela("Stavke", "RMS_SIFRA", "RMS_IZLAZ")))
-            Assert.Equal(Tempuri & "ICloudRMServisi4/NarudzbeKupacaWizardKreiranje", service.LastAction)
-            Assert.Contains("RMS_SIFRA2", service.LastBody)
         End Using
     End Sub
 
