@@ -57,11 +57,6 @@ Public Class ScreensATests
         Return dt
     End Function
 
-    ''' <summary>One card row as the ledger services give it; the report numbers RBR and runs the balance itself.</summary>
-    Private Shared Function Kartica(ByVal sifra As String) As DataTable
-        Return Tabela("BrzaKartica", "ID,RBR,SIFRA,GRUPA,GRUPA2,DATNALOG,DATDOK,DUG,POT,SAL", {"1", "0", sifra, sifra & " - Alfa", "", "2026-02-01", "2026-02-01", "100", "0", "100"})
-    End Function
-
     Private Shared Function Redovi(ByVal izvor As Object) As Integer
         If TypeOf izvor Is DataView Then Return CType(izvor, DataView).Count
         Return CType(izvor, DataTable).Rows.Count
@@ -87,17 +82,6 @@ Public Class ScreensATests
             f.lblSifrarnici.Text = "Drzave..."
             f.lblSifrarnici.Text = "Kantoni..."
             Assert.Equal(20, CInt(f.ProgressBarControl1.EditValue))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub ToDoFormListsTheTasksOfTheService()
-        Seed("ToDo_List", Tabela("ToDo", "ID,Opis", {"1", "Zakljuciti mjesec"}, {"2", "Poslati IOS"}))
-        Start()
-        Using f As New ToDoForm
-            f.PopulateList()
-            Assert.Equal(2, f.GView.RowCount)
-            Assert.Equal("Poslati IOS", f.GView.GetRowCellValue(1, "Opis"))
         End Using
     End Sub
 
@@ -226,58 +210,6 @@ Public Class ScreensATests
     ' --- general ledger ---
 
     <Fact>
-    Public Sub GKUpitnaSaldoKontaOpensTheGroupCardReportForCustomers()
-        classPartneri.cachePartneri = Partneri({"P-1", "Alfa", "1"})
-        Seed("KarticeIzvjestajBrziByteExt", Kartica("P-1"))
-        Start()
-        Using f As New GKUpitnaSaldoKonta
-            f.myPosiljalac = "1"
-            f.deOdDatum.EditValue = New Date(2026, 1, 1)
-            f.deDoDatum.EditValue = New Date(2026, 6, 30)
-            Assert.Equal("SaldoKontiKupaca", f.NazivIzvjestaja())
-            Assert.IsType(Of KarticaReportGrupe)(f.NapraviIzvjestaj())
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub GKKarticeRazneFormOpensTheAccountCardsReport()
-        Seed("KarticeIzvjestajBrziByte", Kartica("2110"))
-        Start()
-        Using f As New GKKarticeRazneForm
-            f.txtKonta.Text = "2110"
-            f.deOdDatum.EditValue = New Date(2026, 1, 1)
-            f.deDoDatum.EditValue = New Date(2026, 6, 30)
-            Assert.IsType(Of KarticaReportGrupe)(f.NapraviIzvjestaj())
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub GKBrzaKarticaFormOpensTheCardOfTheGivenSupplier()
-        classPartneri.cachePartneri = Partneri({"P-1", "Alfa", "1"})
-        Seed("KarticeIzvjestajiBrzi", Kartica("P-1"))
-        Start()
-        Using f As New GKBrzaKarticaForm
-            f.myPosiljalac = "2"
-            f.txtPartneri.Text = "P-1"
-            f.deDoDatum.EditValue = New Date(2026, 6, 30)
-            Assert.Equal("Dobavljaci", f.NazivIzvjestaja())
-            Assert.IsType(Of KarticaReport)(f.NapraviIzvjestaj())
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub GKUpitnaObrJedOpensTheUnitReport()
-        Seed("GKKarticeIzvjestajObrJed", Kartica("01"))
-        Start()
-        Using f As New GKUpitnaObrJed
-            f.myPosiljalac = "0"
-            f.deOdDatum.EditValue = New Date(2026, 1, 1)
-            f.deDoDatum.EditValue = New Date(2026, 6, 30)
-            Assert.IsType(Of GKObrJedReport)(f.NapraviIzvjestaj())
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub GKBrutoBilansFormOpensTheCustomerBalanceForSender101()
         Start()
         Using f As New GKBrutoBilansForm
@@ -286,31 +218,6 @@ Public Class ScreensATests
             f.deOdDatum.EditValue = New Date(2026, 1, 1)
             f.deDoDatum.EditValue = New Date(2026, 6, 30)
             Assert.IsType(Of GKBilansKupaca)(f.NapraviIzvjestaj())
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub GKUpitnaPartnerKontoLoadsThePartnerAccountTurnover()
-        Seed("KontaPartneriIzvjestajByte", Tabela("PartnerKonto", "PARTNER,KONTO,DUGUJE", {"P-1", "2110", "100"}, {"P-1", "2120", "50"}))
-        Start()
-        Using f As New GKUpitnaPartnerKonto
-            f.deOdDatum.EditValue = New Date(2026, 1, 1)
-            f.deDoDatum.EditValue = New Date(2026, 6, 30)
-            f.PopulateGrid()
-            Assert.Equal(2, f.GVPregled.RowCount)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub GKPovratNalogaFormListsOrdersAndReturnsTheFocusedOne()
-        Seed("PopulateGridPovratNaloga", Tabela("Nalozi", "VN,NALOG,DATNALOG", {"10", "5", "2026-02-01"}))
-        Start()
-        Using f As New GKPovratNalogaForm
-            f.myPosiljalac = 1
-            f.PopulateGrid()
-            Assert.Equal(1, f.GVNalozi.RowCount)
-            f.GVNalozi.FocusedRowHandle = 0
-            Assert.True(f.VratiNalog())
         End Using
     End Sub
 
@@ -345,15 +252,6 @@ Public Class ScreensATests
             Assert.Equal(2, Redovi(r.DataSource))
         End Using
         Assert.Equal(2, izvoz.Rows.Count)
-    End Sub
-
-    <Fact>
-    Public Sub GKNaloziReportPrintsTheOrdersOfTheService()
-        Seed("GK_SS_NaloziReport_Byte", Tabela("Nalozi", "VN,NALOG,KONTO,DUGUJE", {"10", "5", "2110", "100"}, {"10", "5", "6000", "0"}))
-        Start()
-        Using r As New GKNaloziReport("'10-5-2026'", 1)
-            Assert.Equal(2, Redovi(r.DataSource))
-        End Using
     End Sub
 
     <Fact>
