@@ -291,9 +291,12 @@ Public Class JobsRobno2Tests
                 JobsInventureTests.Kalkulacija(f)
                 Dim d = JobsAlatiTests.Pokreni(Of CjenDobavBeldeliaForm)(f, f.rpALATI, f.ALCjeneDobavljaca)
                 Assert.True(SacekajDok(Function() d.gvCijene.RowCount = 2))
-                d.gvCijene.FocusedRowHandle = d.gvCijene.LocateByValue(0, d.colSKC_SIFRA, "A2")
-                d.gvCijene.FocusedRowHandle = d.gvCijene.LocateByValue(0, d.colSKC_SIFRA, "A1")
+                ' Each focus asks for its article's info on a worker thread: A2's answer is awaited before A1 is focused, so it
+                ' cannot come after A1's.
                 Dim info = Function() TryCast(d.GCArtikalInfo.DataSource, DataTable)
+                d.gvCijene.FocusedRowHandle = d.gvCijene.LocateByValue(0, d.colSKC_SIFRA, "A2")
+                Assert.True(SacekajDok(Function() info() IsNot Nothing AndAlso info().Rows.Count = 1 AndAlso CStr(info().Rows(0)("ART_SIFRA")) = "A2"))
+                d.gvCijene.FocusedRowHandle = d.gvCijene.LocateByValue(0, d.colSKC_SIFRA, "A1")
                 Assert.True(SacekajDok(Function() info() IsNot Nothing AndAlso info().Rows.Count = 1 AndAlso CStr(info().Rows(0)("ART_SIFRA")) = "A1"))
                 Assert.Equal("2 Prodavnica 1 10", info().Rows(0)("SKLADISTE") & " " & info().Rows(0)("SKLADISTENAZIV") & " " & CDec(info().Rows(0)("STANJE")).ToString("0"))
                 Assert.True(SacekajDok(Function() d.lblNajnizaNC.Text.Contains(FormatDateTime(Today, DateFormat.ShortDate))))
