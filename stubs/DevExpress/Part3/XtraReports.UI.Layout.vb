@@ -251,7 +251,8 @@ Namespace DevExpress.XtraReports.UI
                         If g.RepeatEveryPage Then repeating.Add(g)
                     Next
                 End If
-                PrintBand(detail)
+                ' the level's last row is the band's last entry (PageBreak.AfterBandExceptLastEntry)
+                PrintBand(detail, i = n - 1)
                 For Each d In details
                     If d.Visible Then
                         If d.OnBeforePrint() AndAlso d.Visible Then
