@@ -23,6 +23,8 @@ Public Class MALGrupeKartica
         lblNaziv.Text = LR(336)
         GVVrste.OptionsBehavior.Editable = True
         GVPopusti.OptionsBehavior.Editable = True
+        ' A store's card type is added in the grid's new-item row.
+        GVVrste.OptionsView.NewItemRowPosition = DevExpress.XtraGrid.Views.Grid.NewItemRowPosition.Bottom
         PopulateGrid()
         Novi()
         SetHourGlass(False)
@@ -37,9 +39,22 @@ Public Class MALGrupeKartica
         isNew = True
         myGrupaID = 0
         txtNaziv.Text = ""
-        ' A new group starts with the columns of the last loaded group and no rows.
+        ' A new group starts with no store types, in the columns classEvsazaCardVrste reads, and with a discount row of
+        ' 0 for each article group (classEvsazaCardPopusti.PopulateGrupeArtikalaZaPopuste; none when there is none).
         dtVrste = dtVrste.Clone
-        dtPopusti = dtPopusti.Clone
+        If dtVrste.Columns.Count = 0 Then
+            dtVrste.Columns.Add("MKG_ID", GetType(Short)).DefaultValue = 0
+            dtVrste.Columns.Add("MKV_PRODAVNICA", GetType(Short))
+            dtVrste.Columns.Add("MKV_VRSTA", GetType(Short))
+        End If
+        dtPopusti = If(classEvsazaCardPopusti.PopulateGrupeArtikalaZaPopuste(), dtPopusti.Clone)
+        dtPopusti.TableName = "GrupePopusti"
+        ' Its rows were made before the amounts' columns and their defaults: they start at 0 too.
+        For Each r As DataRow In dtPopusti.Rows
+            For Each k In {"MKG_ID", "MKA_CASH", "MKA_KARTICA", "MKA_GORNJILIMIT"}
+                r(k) = dtPopusti.Columns(k).DefaultValue
+            Next
+        Next
         GCVrste.DataSource = dtVrste
         GCPopusti.DataSource = dtPopusti
         txtNaziv.Focus()
@@ -63,8 +78,9 @@ Public Class MALGrupeKartica
         isNew = False
         myGrupaID = CShort(ds.Tables("GrupaKartica").Rows(0)("MKG_ID"))
         txtNaziv.Text = NullToPrazno(ds.Tables("GrupaKartica").Rows(0)("MKG_NAZIV"))
-        If ds.Tables.Contains("VrsteKartica") Then dtVrste = ds.Tables("VrsteKartica").Copy
-        If ds.Tables.Contains("GrupePopusti") Then dtPopusti = ds.Tables("GrupePopusti").Copy
+        ' A group kept without types or discounts has none: not the rows of the group shown before.
+        dtVrste = If(ds.Tables.Contains("VrsteKartica"), ds.Tables("VrsteKartica").Copy, dtVrste.Clone)
+        dtPopusti = If(ds.Tables.Contains("GrupePopusti"), ds.Tables("GrupePopusti").Copy, dtPopusti.Clone)
         GCVrste.DataSource = dtVrste
         GCPopusti.DataSource = dtPopusti
     End Sub
@@ -85,6 +101,12 @@ Public Class MALGrupeKartica
         If rez < 0 Then Return rez
         Sviraj("STAVKA")
         PopulateGrid()
+        ' The saved group stays loaded under its id, and focused in the list, so a second save changes it and adds no
+        ' other, and delete and print take it.
+        If rez > 0 Then LoadGrupa(CShort(rez))
+        For i = 0 To GVGrupe.RowCount - 1
+            If CInt(GVGrupe.GetDataRow(i)("MKG_ID")) = rez Then GVGrupe.FocusedRowHandle = i
+        Next
         Return rez
     End Function
 

@@ -10,9 +10,10 @@
 '   to (CloudRM POS_Fakture_Otplatni_Uplata_Kredita_Print_GK).
 ' - CRM: a partner's and an article's journal (CloudAlati CRM_Partner_Journal, CloudArtikli CRM_Artikal_Journal) and the
 '   call centre's partner balance (CallCentar_PartnerSaldo).
-' - The loyalty club: a card group as its save keeps it (CloudKlubPotrosaca DajGrupuKartica, BrisiGrupuKartica: family
-'   GrupeKartica), its discounts' print (DajGrupuKarticaReport) and a transfer of points between two cards (PrenesiBodove,
-'   kept as SnimiBodove keeps points, Kontrole.vb).
+' - The loyalty club: a card group as its save keeps it (CloudKlubPotrosaca SnimiGrupuKarticu, DajGrupuKartica,
+'   BrisiGrupuKartica: family GrupeKartica, its types and discounts under the group's id), its discounts' print
+'   (DajGrupuKarticaReport) and a transfer of points between two cards (PrenesiBodove, kept as SnimiBodove keeps points,
+'   Kontrole.vb).
 ' - The document manager: a document moved or copied to another folder or name (CloudDocumentManager MoveDocument), an
 '   article's documents (CloudSifrarnici2 Artikli_Doc_PopulateDG), the sync of the index with the files (SyncDocuments:
 '   here one kept list, nothing to sync).
@@ -27,7 +28,8 @@ Partial Public Class Store
     Private Shared ReadOnly KasaOperacije As String() = {"GetSQLDate", "SyncDocuments", "PrenesiBodove", "ToDo_Snimi", "POS_PregledSmjeneTouch", "POS_PrometSmjene_DOS",
         "POS_ReklamiraniPrekoBF", "UcitajPOSRacun", "RaspolozivostArtiklaZaPOS", "MaksimalniDugPartnera_Preostalo", "CallCentar_PartnerSaldo",
         "POS_Fakture_Otplatni_Uplata_Kredita_Print_GK", "CRM_Partner_Journal", "CRM_Artikal_Journal", "DajGrupuKarticaReport", "Fiskalizacija_BrojUredjaja",
-        "MoveDocument", "Artikli_Doc_PopulateDG", "Dashboard_ToDoList", "DajGrupuKartica", "BrisiGrupuKartica", "Import_Racuna_XML", "Fiskalizacija_PopulateGRID_Tehnicki"}
+        "MoveDocument", "Artikli_Doc_PopulateDG", "Dashboard_ToDoList", "DajGrupuKartica", "BrisiGrupuKartica", "Import_Racuna_XML", "Fiskalizacija_PopulateGRID_Tehnicki",
+        "SnimiGrupuKarticu"}
 
     ''' <summary>The answer of an operation of this part, or Nothing for any other operation.</summary>
     Private Function Kasa(op As Operacija, firma As String, ulaz As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
@@ -56,6 +58,49 @@ Partial Public Class Store
                 SyncLock _lock
                     Return Procitano(op, ulaz, NapraviPogled(Kept(firma, porodica, False), porodica, New List(Of KeyValuePair(Of String, Object)) From {filter}, Nothing))
                 End SyncLock
+            Case "SnimiGrupuKarticu"
+                ' A card group's save (MALGrupeKartica): its header (GrupaKartica) under its id, a new one (id 0) under the next
+                ' free id, and its store card types (VrsteKartica) and discounts (GrupePopusti) in place of those kept for the
+                ' group, each row under the group's id (the screen's new rows carry 0). The answer is the group's id.
+                Dim poslano = CType(v("xDS"), DataSet)
+                Dim glava = If(poslano Is Nothing, Nothing, poslano.Tables("GrupaKartica"))
+                If glava Is Nothing OrElse glava.Rows.Count = 0 Then Return New Dictionary(Of String, Object) From {{"", -1}, {"sMsg", ""}}
+                Dim grupa As Integer
+                SyncLock _lock
+                    Dim grupe = Kept(firma, "GrupeKartica", True)
+                    grupa = If(IsDBNull(glava.Rows(0)("MKG_ID")), 0, CInt(glava.Rows(0)("MKG_ID")))
+                    If grupa <= 0 Then
+                        Dim dosad = grupe.Tables("GrupaKartica")
+                        grupa = If(dosad Is Nothing, 0, dosad.Rows.Cast(Of DataRow)().Select(Function(x) CInt(x("MKG_ID"))).DefaultIfEmpty(0).Max()) + 1
+                    End If
+                    For Each t As DataTable In poslano.Tables
+                        If Not t.Columns.Contains("MKG_ID") Then Continue For
+                        Dim cilj = grupe.Tables(t.TableName)
+                        If cilj Is Nothing Then
+                            cilj = t.Clone()
+                            cilj.Constraints.Clear()
+                            cilj.PrimaryKey = Nothing
+                            grupe.Tables.Add(cilj)
+                        End If
+                        For Each c As DataColumn In t.Columns
+                            If Not cilj.Columns.Contains(c.ColumnName) Then cilj.Columns.Add(c.ColumnName, c.DataType)
+                        Next
+                        For Each r In cilj.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("MKG_ID")) = grupa.ToString()).ToList()
+                            cilj.Rows.Remove(r)
+                        Next
+                        For Each r As DataRow In t.Rows
+                            If r.RowState = DataRowState.Deleted Then Continue For
+                            Dim n = cilj.NewRow()
+                            For Each c As DataColumn In t.Columns
+                                n(c.ColumnName) = r(c)
+                            Next
+                            n("MKG_ID") = grupa
+                            cilj.Rows.Add(n)
+                        Next
+                        cilj.AcceptChanges()
+                    Next
+                End SyncLock
+                Return New Dictionary(Of String, Object) From {{"", grupa}, {"sMsg", ""}}
             Case "BrisiGrupuKartica"
                 SyncLock _lock
                     For Each t As DataTable In Kept(firma, "GrupeKartica", True).Tables

@@ -113,17 +113,32 @@ Public Class ScreensCTests
         End Using
     End Sub
 
+    ' A new group with a store's card type and a cash discount on article group 10, saved twice: one group, its type and
+    ' discount kept under its id, the discount's other amounts 0.
     <Fact>
     Public Sub MALGrupeKarticaSavesAGroupAndLoadsIt()
-        Using f As New MALGrupeKartica
-            f.txtNaziv.Text = "Zlatna"
-            Dim id = f.Snimi()
-            Assert.True(id > 0)
-            Assert.Contains(Tabela(f.GCGrupe).Rows.Cast(Of DataRow), Function(r) CStr(r("MKG_NAZIV")) = "Zlatna")
-            f.txtNaziv.Text = ""
-            f.LoadGrupa(CShort(id))
-            Assert.Equal("Zlatna", f.txtNaziv.Text)
-        End Using
+        Dim grupe = classArtikliKategorije.cacheGrupeArtikala
+        classArtikliKategorije.cacheGrupeArtikala = ScreensCServer.T("tblArtGrupe", {"AGP_ID", "AGP_NAZIV", "AGP_KATEGORIJA"}, {"10", "Pice", "1"})
+        Try
+            Using f As New MALGrupeKartica
+                f.Show()
+                f.txtNaziv.Text = "Zlatna"
+                Tabela(f.GCVrste).Rows.Add(0, 1, 2)
+                Tabela(f.GCPopusti).Rows(0)("MKA_CASH") = 5D
+                Dim id = f.Snimi()
+                Assert.True(id > 0)
+                Assert.Equal(id, f.Snimi())
+                Assert.Single(Tabela(f.GCGrupe).Rows.Cast(Of DataRow), Function(r) CStr(r("MKG_NAZIV")) = "Zlatna")
+                f.txtNaziv.Text = ""
+                f.LoadGrupa(CShort(id))
+                Assert.Equal("Zlatna", f.txtNaziv.Text)
+                Assert.Equal(id & " 1 2", String.Join(" ", Tabela(f.GCVrste).Rows(0).ItemArray))
+                Dim popust = Tabela(f.GCPopusti).Rows.Cast(Of DataRow)().Single()
+                Assert.Equal(id & " 10 5 0 0", String.Join(" ", {"MKG_ID", "MKA_GRUPAARTIKALA", "MKA_CASH", "MKA_KARTICA", "MKA_GORNJILIMIT"}.Select(Function(k) CDec(popust(k)).ToString("0"))))
+            End Using
+        Finally
+            classArtikliKategorije.cacheGrupeArtikala = grupe
+        End Try
     End Sub
 
     ' A period saved through the club's class for its periods (classEvsazaCardPeriodi): the periods' screen lists it.
