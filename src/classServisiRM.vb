@@ -981,7 +981,11 @@ Public Class classServisiRM
         If _clientApp Is Nothing OrElse _clientApp.IsDisposed Then Exit Sub
         ' The forms declare some callbacks Friend (UgovoriTenderiForm's), which a late-bound call does not reach.
         Dim metoda = _clientApp.GetType().GetMethod(Callback, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
-        _clientApp.Invoke(New MethodInvoker(Sub() metoda.Invoke(_clientApp, New Object() {dt, NullToPrazno(sMsg)})))
+        Try
+            _clientApp.Invoke(New MethodInvoker(Sub() metoda.Invoke(_clientApp, New Object() {dt, NullToPrazno(sMsg)})))
+        Catch ex As InvalidOperationException When _clientApp.IsDisposed OrElse Not _clientApp.IsHandleCreated
+            ' The form was closed while this thread read: there is no one left to tell (the exception would end the program).
+        End Try
     End Sub
 
     ''' <summary>
