@@ -73,32 +73,21 @@ Partial Public Class Store
                         Dim dosad = grupe.Tables("GrupaKartica")
                         grupa = If(dosad Is Nothing, 0, dosad.Rows.Cast(Of DataRow)().Select(Function(x) CInt(x("MKG_ID"))).DefaultIfEmpty(0).Max()) + 1
                     End If
-                    For Each t As DataTable In poslano.Tables
-                        If Not t.Columns.Contains("MKG_ID") Then Continue For
+                    For Each t In poslano.Tables.Cast(Of DataTable)().Where(Function(x) x.Columns.Contains("MKG_ID"))
                         Dim cilj = grupe.Tables(t.TableName)
-                        If cilj Is Nothing Then
-                            cilj = t.Clone()
-                            cilj.Constraints.Clear()
-                            cilj.PrimaryKey = Nothing
-                            grupe.Tables.Add(cilj)
-                        End If
-                        For Each c As DataColumn In t.Columns
-                            If Not cilj.Columns.Contains(c.ColumnName) Then cilj.Columns.Add(c.ColumnName, c.DataType)
-                        Next
-                        For Each r In cilj.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("MKG_ID")) = grupa.ToString()).ToList()
-                            cilj.Rows.Remove(r)
-                        Next
-                        For Each r As DataRow In t.Rows
-                            If r.RowState = DataRowState.Deleted Then Continue For
-                            Dim n = cilj.NewRow()
-                            For Each c As DataColumn In t.Columns
-                                n(c.ColumnName) = r(c)
+                        If cilj IsNot Nothing Then
+                            For Each r In cilj.Rows.Cast(Of DataRow)().Where(Function(x) Convert.ToString(x("MKG_ID")) = grupa.ToString()).ToList()
+                                cilj.Rows.Remove(r)
                             Next
-                            n("MKG_ID") = grupa
-                            cilj.Rows.Add(n)
+                        End If
+                        t.Columns("MKG_ID").ReadOnly = False
+                        For Each r In t.Rows.Cast(Of DataRow)().Where(Function(x) x.RowState <> DataRowState.Deleted)
+                            r("MKG_ID") = grupa
                         Next
-                        cilj.AcceptChanges()
                     Next
+                    ' The rows sent are added, and the columns the kept tables lack.
+                    grupe.Merge(poslano, False, MissingSchemaAction.Add)
+                    grupe.AcceptChanges()
                 End SyncLock
                 Return New Dictionary(Of String, Object) From {{"", grupa}, {"sMsg", ""}}
             Case "BrisiGrupuKartica"
