@@ -75,6 +75,7 @@ Public Class ALAVRManagerForm
             GControl.DataSource = MyDataSet.Tables(0)
 
         Catch ex As Exception
+            myCloudGKClient.Abort()
             WarningMessage(ex.Message)
         End Try
 
@@ -296,7 +297,7 @@ Public Class ALAVRManagerForm
         FirmaBrick = e.Graph.DrawString(GetFirma.FirmaIme, Color.Black, New RectangleF(0, 0, 150, 25), DevExpress.XtraPrinting.BorderSide.None)
         FirmaBrick.Font = New Font("Tahoma", 8.25, FontStyle.Regular)
 
-        myTextBrick.StringFormat = New DevExpress.XtraPrinting.BrickStringFormat(StringAlignment.Near)
+        FirmaBrick.StringFormat = New DevExpress.XtraPrinting.BrickStringFormat(StringAlignment.Near)
 
     End Sub
 
