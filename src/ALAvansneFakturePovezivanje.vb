@@ -62,6 +62,7 @@ Public Class ALAvansneFakturePovezivanje
             GCAvansne.DataSource = dS.Tables(0).Copy()
             dS.Dispose()
         Catch ex As Exception
+            BL.Abort()
             WarningMessage(ex.Message)
         End Try
     End Sub
@@ -87,6 +88,7 @@ Public Class ALAvansneFakturePovezivanje
             GCStornePovezane.DataSource = dS.Tables(0).Copy()
             dS.Dispose()
         Catch ex As Exception
+            BL.Abort()
             WarningMessage(ex.Message)
         End Try
     End Sub
@@ -103,6 +105,7 @@ Public Class ALAvansneFakturePovezivanje
             GCStorneNepovezane.DataSource = dS.Tables(0).Copy()
             dS.Dispose()
         Catch ex As Exception
+            BL.Abort()
             WarningMessage(ex.Message)
         End Try
     End Sub
@@ -131,6 +134,7 @@ Public Class ALAvansneFakturePovezivanje
         If avansnaFaktura > 0 AndAlso storno > 0 Then
             ' The grids are changed locally before the service call. Only a success, meaning an
             ' empty Result, reaches the reload below.
+            Dim povezana As Object = GVAvansne.GetFocusedRowCellValue(colPOVEZANA)
             GVAvansne.SetFocusedRowCellValue(col1RMZ_OTAC_ID, 0)
             GVAvansne.SetFocusedRowCellValue(colPOVEZANA, "Ne")
             Dim row As DataRow = DirectCast(GCStorneNepovezane.DataSource, DataTable).NewRow()
@@ -152,10 +156,13 @@ Public Class ALAvansneFakturePovezivanje
                 Result = BL.Servis_Avansne_Fakture_Povezivanje_Oslobodi(gFirmaGUID, avansnaFaktura, storno)
                 BL.Close()
                 If Result <> "" Then
+                    VratiLokalnuPromjenu(storno, povezana, row, GCStorneNepovezane)
                     WarningMessage(Result)
                     Exit Sub
                 End If
             Catch ex As Exception
+                BL.Abort()
+                VratiLokalnuPromjenu(storno, povezana, row, GCStorneNepovezane)
                 WarningMessage(ex.Message)
                 Exit Sub
             End Try
@@ -181,6 +188,8 @@ Public Class ALAvansneFakturePovezivanje
         Dim storno As Integer = GVStorneNepovezane.GetFocusedRowCellValue(col3RMZ_ID)
         If avansnaFaktura > 0 AndAlso storno > 0 Then
             ' btnDown_Click later reads this value back as the reversal to release.
+            Dim staroOtac As Object = GVAvansne.GetFocusedRowCellValue(col1RMZ_OTAC_ID)
+            Dim povezana As Object = GVAvansne.GetFocusedRowCellValue(colPOVEZANA)
             GVAvansne.SetFocusedRowCellValue(col1RMZ_OTAC_ID, storno)
             GVAvansne.SetFocusedRowCellValue(colPOVEZANA, "Da")
             Dim row As DataRow = DirectCast(GCStornePovezane.DataSource, DataTable).NewRow()
@@ -202,16 +211,26 @@ Public Class ALAvansneFakturePovezivanje
                 Result = BL.Servis_Avansne_Fakture_Povezivanje_Povezi(gFirmaGUID, avansnaFaktura, storno)
                 BL.Close()
                 If Result <> "" Then
+                    VratiLokalnuPromjenu(staroOtac, povezana, row, GCStornePovezane)
                     WarningMessage(Result)
                     Exit Sub
                 End If
             Catch ex As Exception
+                BL.Abort()
+                VratiLokalnuPromjenu(staroOtac, povezana, row, GCStornePovezane)
                 WarningMessage(ex.Message)
                 Exit Sub
             End Try
             ' After a successful link, only the unlinked list is reloaded from the service.
             Call PopulateGRID_2()
         End If
+    End Sub
+
+    Private Sub VratiLokalnuPromjenu(otacId As Object, povezana As Object, red As DataRow, grid As DevExpress.XtraGrid.GridControl)
+        GVAvansne.SetFocusedRowCellValue(col1RMZ_OTAC_ID, otacId)
+        GVAvansne.SetFocusedRowCellValue(colPOVEZANA, povezana)
+        red.Table.Rows.Remove(red)
+        grid.RefreshDataSource()
     End Sub
 
 End Class
