@@ -18,8 +18,10 @@ Public Class ALCirPismaReport
 			End If
 		Catch ex As Net.WebException
 			Poruka = ex.ToString
+			Repository.Abort()
 		Catch ex As Exception
 			Poruka = ex.ToString
+			Repository.Abort()
 		End Try
 
 		lblBroj.Text = LR(369, -1) & ":"
@@ -54,11 +56,11 @@ Public Class ALCirPismaReport
 
 		Izvjestaji1.Tables.Clear()
 		Try
-			' When the service call failed, Temp has no tables, so this throws and its message
-			' replaces the earlier one.
+			' When the service call failed, Temp has no tables, so this throws; the earlier
+			' message is kept.
 			Izvjestaji1.Tables.Add(Temp.Tables(0).Copy)
 		Catch ex As Exception
-			Poruka = ex.Message
+			If Poruka = "" Then Poruka = ex.Message
 		End Try
 
 		Temp.Dispose()
