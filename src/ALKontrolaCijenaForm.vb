@@ -88,6 +88,9 @@ Public Class ALKontrolaCijenaForm
         If Not System.IO.File.Exists(putDoXML) Then Exit Sub
 
         Try
+            'Vrati grid postavke
+            PGC.RestoreLayoutFromXml(putDoXML)
+
             ' Runs from the constructor, before Load. Saved StartUp is 0, which is
             ' FormStartPosition.Manual, so the saved Location is used instead of CenterScreen.
             Me.StartPosition = CType(CInt(GetUser.UserSettings(GetUser.UserID & "|" & Me.Name.ToString & "|StartUp").Value1), FormStartPosition)
