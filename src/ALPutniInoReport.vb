@@ -58,8 +58,10 @@ Partial Public Class ALPutniInoReport
                 WarningMessage(errMsg)
             End If
         Catch er As System.Net.WebException
+            cloud.Abort()
             GlobalServiceMessage("ALPutniInoReport", er.ToString)
         Catch ex As Exception
+            cloud.Abort()
             WarningMessage(errMsg & "-->" & ex.ToString)
         End Try
 
@@ -72,7 +74,9 @@ Partial Public Class ALPutniInoReport
         PIzvjestaji1.Tables.Clear()
         ' A DataTable can belong to only one DataSet, so a copy is added; the copy also stays
         ' valid after DS is disposed. Only the first returned table reaches the report.
-        PIzvjestaji1.Tables.Add(DS.Tables(0).Copy)
+        If DS.Tables.Count > 0 Then
+            PIzvjestaji1.Tables.Add(DS.Tables(0).Copy)
+        End If
 
         DS.Dispose()
 
