@@ -266,7 +266,7 @@ Partial Public Class ALPutniVozilaTeretniReport
         Me.XrTableCell516.Padding = New DevExpress.XtraPrinting.PaddingInfo(11, 10, 0, 0, 254.0!)
         Me.XrTableCell516.StylePriority.UseBorders = False
         Me.XrTableCell516.StylePriority.UsePadding = False
-        Me.XrTableCell516.Text = "(12-11) sat/min"
+        Me.XrTableCell516.Text = "(18-17) sat/min"
         Me.XrTableCell516.Weight = 0.35253977290788785R
         '
         'XrTable9
