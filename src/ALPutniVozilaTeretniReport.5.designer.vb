@@ -388,7 +388,7 @@ Partial Class ALPutniVozilaTeretniReport
         '
         'XrTableCell2
         '
-        Me.XrTableCell2.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "dtPutniVozila.PV_UKUPNAMASA", "{0:n0}")})
+        Me.XrTableCell2.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "dtPutniVozila.PV_UKUPNAMASA", "{0:n2}")})
         Me.XrTableCell2.Dpi = 254.0!
         Me.XrTableCell2.Name = "XrTableCell2"
         Me.XrTableCell2.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
