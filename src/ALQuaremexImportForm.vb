@@ -209,6 +209,7 @@ Public Class ALQuaremexImportForm
             End If
         Catch ex As Exception
             Windows.Forms.Cursor.Current = Cursors.Default
+            svc.Abort()
             GlobalServiceMessage("ALQuaremexImportForm-Procesiraj", ex.ToString)
             Exit Sub
         End Try
@@ -449,7 +450,7 @@ Public Class ALQuaremexImportForm
 
 
             'SKLADIŠTE------------------------------------Test inventure------------------------------------- 
-            If xlDT.Columns.Contains("VD") <> "1" Then
+            If sTemp <> "1" Then
 
 
                 'SKLADIŠTE----------------------------------------------------------------------------------------------------------------------------------------------- ustvari u ZENDELOR fajlu prenosnica nije
@@ -494,6 +495,7 @@ Public Class ALQuaremexImportForm
             End If
         Catch ex As Exception
             Windows.Forms.Cursor.Current = Cursors.Default
+            svc.Abort()
             GlobalServiceMessage("ALZZOIRImportForm-Procesiraj", ex.ToString)
             Exit Sub
         End Try
