@@ -88,6 +88,7 @@ Partial Public Class ALServisAvansneFakture
             lDT.Dispose()
             DS.Dispose()
         Catch ex As Exception
+            ws.Abort()
             WarningMessage(ex.Message)
         End Try
     End Sub
@@ -252,6 +253,7 @@ Partial Public Class ALServisAvansneFakture
                 Exit Sub
             End If
         Catch ex As Exception
+            ws.Abort()
             WarningMessage(ex.Message)
             Exit Sub
         End Try
@@ -261,8 +263,10 @@ Partial Public Class ALServisAvansneFakture
         Me.Close()
 
         Try
-            ' Failures here are ignored, for example when the list was never opened.
-            My.Forms.FUFaktureForm.Close()
+            ' Failures here are ignored.
+            For Each _F As FUFaktureForm In Application.OpenForms.OfType(Of FUFaktureForm)().Where(Function(x) x.VrstaDokumenta = VrsteDokumenata.VeleprodajneFakture).ToList()
+                _F.Close()
+            Next
         Catch
         End Try
 
