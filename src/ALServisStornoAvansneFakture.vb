@@ -65,6 +65,7 @@ Public Class ALServisStornoAvansneFakture
             ' Only the first table of the returned set is shown; on error the grid stays empty.
             GControl.DataSource = DS.Tables(0)
         Catch ex As Exception
+            clouserviceAVZ.Abort()
             Call WarningMessage(ex.Message)
         End Try
     End Sub
@@ -285,7 +286,7 @@ Public Class ALServisStornoAvansneFakture
 
         ' This loop reads the same selection again, row by row.
         For idx As Integer = 0 To GView.GetSelectedRows.Length - 1
-
+            If GView.IsGroupRow(GView.GetSelectedRows(idx)) Then Continue For
             oRow = GView.GetDataRow(GView.GetSelectedRows(idx))
 
             dbPartnerID = oRow.Item("RMZ_PARTNER")
@@ -301,8 +302,8 @@ Public Class ALServisStornoAvansneFakture
             n_PARTNERID = RMZrow.P13_RMZ_PARTNER
             n_Datum = CDate(deDatum.EditValue)
 
-            ' The number is taken for the current calendar year, not the year chosen in deDatum.
-            n_RMZ_DOK = RMZrow.DajMiNoviBrojFakture(RMZrow.P02_RMZ_SKLADISTE, Year(Now), RMZrow.P09_RMZ_VD, False, "")
+            ' The number is taken for the year chosen in deDatum.
+            n_RMZ_DOK = RMZrow.DajMiNoviBrojFakture(RMZrow.P02_RMZ_SKLADISTE, Year(n_Datum), RMZrow.P09_RMZ_VD, False, "")
             ' Example: original dated 1 March with due date 31 March gives 30; reversal dated 10
             ' April gets due date 10 May.
             n_RMZ_DPO = DateAdd(DateInterval.Day, dbDPO_diff, n_Datum)
