@@ -30,7 +30,10 @@ Public Class ALUgovorPrint
             dtUgovor = _client.Ugovori_GetZagData(gFirmaGUID, UgovorID).Tables(0)
             _client.Close()
         Catch ex As Exception
+            _client.Abort()
             sb.Append(ex.ToString)
+            lblTekstTopRich.Text = ""
+            lblTekstTopRich.Html = System.Net.WebUtility.HtmlEncode(sb.ToString())
             Exit Sub
         End Try
 
