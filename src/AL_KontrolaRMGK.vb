@@ -70,6 +70,7 @@ Public Class AL_KontrolaRMGK
             End If
 
         Catch ex As Exception
+            myCloudGK.Abort()
             MsgBox(ex.ToString)
             Exit Sub
         End Try
@@ -130,6 +131,7 @@ Public Class AL_KontrolaRMGK
             End If
 
         Catch ex As Exception
+            myCloudGK.Abort()
             MsgBox(ex.ToString)
             Exit Sub
         End Try
