@@ -27,6 +27,7 @@ Public Class AL_KontrolaRMGK2
             _dt_Operateri = clientCL.KontrolaGKRM_GK(gFirmaGUID, myVN, myNALOG, myDatNalog)
             clientCL.Close()
         Catch ex As Exception
+            clientCL.Abort()
             ' On failure only this grid stays empty; Load still fills the other one.
             MsgBox(ex.ToString)
             Exit Sub
@@ -53,6 +54,7 @@ Public Class AL_KontrolaRMGK2
             _dt_Operateri = clientCL.KontrolaGKRM_RM(gFirmaGUID, myVN, myNALOG, myDatNalog, gLanguage)
             clientCL.Close()
         Catch ex As Exception
+            clientCL.Abort()
             MsgBox(ex.ToString)
             Exit Sub
         End Try
