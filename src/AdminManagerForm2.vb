@@ -33,6 +33,7 @@ Public Class AdminManagerForm2
             End If
 
         Catch exc As Exception
+            cRMServis.Abort()
             WarningMessage(exc.Message)
         End Try
     End Sub
@@ -152,9 +153,11 @@ Public Class AdminManagerForm2
                     End If
                 Next
 
+                nizDataID = classRMZag.Knjizi_Robno(pomNiz, CType(VD, VrsteDokumenata), VN, nalog, datNalog, smjer, True, False, False, 0, poruka)
                 If Not String.IsNullOrEmpty(poruka) Then IzvjestajRS.Append(poruka)
 
-                imeVrstedokumenta = System.Enum.GetName(GetType(VrsteDokumenata), VD)
+                smjer = String.Empty
+                imeVrstedokumenta = System.Enum.GetName(GetType(VrsteDokumenata), CShort(dv.Item(i)("VD")))
                 For Each vrsta As VrstaDokumentaRes In [Enum].GetValues(GetType(VrstaDokumentaRes))
                     If imeVrstedokumenta = vrsta.ToString Then
                         smjer = LR(Short.Parse(CStr(vrsta)), -1)
