@@ -275,7 +275,7 @@ Partial Class AnalizaRizikaReport
         '
         Me.XrLabel5.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.Dot
         Me.XrLabel5.Borders = DevExpress.XtraPrinting.BorderSide.Right
-        Me.XrLabel5.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "DTAnalizaRizika.UkupnoNezatvoreno", "{0:n0}")})
+        Me.XrLabel5.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "DTAnalizaRizika.UkupnoNezatvoreno", "{0:n2}")})
         Me.XrLabel5.LocationFloat = New DevExpress.Utils.PointFloat(391.6667!, 1.999998!)
         Me.XrLabel5.Name = "XrLabel5"
         Me.XrLabel5.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
