@@ -23,16 +23,18 @@ Public Class ArtikliFZOForm
             If Me.MyFZO <> "" Then
                 Dim I As Integer
                 ' MyFZO has the form "code;qty|code;qty". A part with no ";" or an unconvertible
-                ' quantity throws; the empty Catch keeps the rows added before it and drops the
-                ' rest.
+                ' quantity throws; that part is skipped and the remaining parts are still read.
                 Dim Fields() As String = Me.MyFZO.Split("|")
                 Dim SubFields() As String
                 For I = 0 To Fields.Length - 1
-                    SubFields = Fields(I).Split(";")
-                    DR = DT.NewRow
-                    DR("SIFRA") = SubFields(0)
-                    DR("KOL") = SubFields(1)
-                    DT.Rows.Add(DR)
+                    Try
+                        SubFields = Fields(I).Split(";")
+                        DR = DT.NewRow
+                        DR("SIFRA") = SubFields(0)
+                        DR("KOL") = SubFields(1)
+                        DT.Rows.Add(DR)
+                    Catch ex As Exception
+                    End Try
                 Next
                 DT.AcceptChanges()
             End If
