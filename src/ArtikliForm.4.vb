@@ -153,6 +153,7 @@ Partial Public Class ArtikliForm
                     nizbajtova2 = Stream.GetBuffer
                     Stream.Close()
                     Stream.Dispose()
+                    bmp.Dispose()
                 Else
                     ' Widths from 100 to 300 keep their size and are only redrawn and
                     ' re-encoded.
@@ -170,6 +171,7 @@ Partial Public Class ArtikliForm
                     nizbajtova2 = Stream.GetBuffer
                     Stream.Close()
                     Stream.Dispose()
+                    bmp.Dispose()
                 End If
                 'slika u veličini za thumbnail
                 Stream = New MemoryStream
@@ -189,6 +191,7 @@ Partial Public Class ArtikliForm
                 nizbajtova3 = Stream.GetBuffer
                 Stream.Close()
                 Stream.Dispose()
+                bmp2.Dispose()
                 'slika u veličini za mali thumbnail 
                 Stream = New MemoryStream
                 ' The small thumbnail is 50 pixels wide, e.g. 1200x800 gives ax = 24 and
@@ -207,6 +210,7 @@ Partial Public Class ArtikliForm
                 nizbajtova4 = Stream.GetBuffer
                 Stream.Close()
                 Stream.Dispose()
+                bmp3.Dispose()
 
                 ' The three sizes are stored under the code plus "_Large", the bare code, and
                 ' the code plus "_TS".
