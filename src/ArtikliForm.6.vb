@@ -230,8 +230,8 @@ Partial Public Class ArtikliForm
                 filename = OpenFD.FileName
 
                 Dim ds As New DataSet("Artikli")
+                Dim uspjeh As Boolean = False
                 SetHourGlass(True)
-                ds.ReadXml(filename)
 
                 Dim v As New CloudDocumentManagerClient
 
@@ -241,6 +241,7 @@ Partial Public Class ArtikliForm
 
                 Try
 
+                    ds.ReadXml(filename)
                     ' An empty return means the import succeeded. Any text returned is shown to
                     ' the user as a warning, and the cache is not refreshed.
                     readALL = v.Import_Sifrarnik(gFirmaGUID, 3, ds, False)
@@ -251,9 +252,11 @@ Partial Public Class ArtikliForm
                     Else
                         Threading.Thread.Sleep(750)
                         Threading.ThreadPool.QueueUserWorkItem(AddressOf classArtikal.QueueArtikli, 1)
+                        uspjeh = True
                     End If
 
                 Catch ex As Exception
+                    v.Abort()
                     WarningMessage(ex.Message)
 
                 Finally
@@ -263,7 +266,7 @@ Partial Public Class ArtikliForm
                 ' This runs after the Try block, so the cursor is restored whether the service
                 ' call succeeds or fails.
                 SetHourGlass(False)
-                OKMessage("Novi šifrarnik uspješno importovan !")
+                If uspjeh Then OKMessage("Novi šifrarnik uspješno importovan !")
 
             Case "6"
                 ' Sync passes 2 to QueueArtikli, while Refresh and the other cache reloads pass 1.
@@ -327,8 +330,8 @@ Partial Public Class ArtikliForm
                 filename = OpenFD.FileName
 
                 Dim ds As New DataSet("Artikli")
+                Dim uspjeh As Boolean = False
                 SetHourGlass(True)
-                ds.ReadXml(filename)
 
                 Dim v As New CloudDocumentManagerClient
 
@@ -338,6 +341,7 @@ Partial Public Class ArtikliForm
 
                 Try
 
+                    ds.ReadXml(filename)
                     readALL = v.Import_Sifrarnik_Append(gFirmaGUID, 3, ds, False)
                     v.Close()
 
@@ -346,9 +350,11 @@ Partial Public Class ArtikliForm
                     Else
                         Threading.Thread.Sleep(750)
                         Threading.ThreadPool.QueueUserWorkItem(AddressOf classArtikal.QueueArtikli, 1)
+                        uspjeh = True
                     End If
 
                 Catch ex As Exception
+                    v.Abort()
                     WarningMessage(ex.Message)
 
                 Finally
@@ -357,7 +363,7 @@ Partial Public Class ArtikliForm
 
 
                 SetHourGlass(False)
-                OKMessage("Novi šifrarnik uspješno importovan !")
+                If uspjeh Then OKMessage("Novi šifrarnik uspješno importovan !")
 
             Case "13"
 
@@ -540,7 +546,7 @@ Partial Public Class ArtikliForm
                     PopulateGrid()
                 End If
 
-                MyFrm.Close()
+                MyFrm.Dispose()
 
             Case "16"
 
@@ -553,7 +559,7 @@ Partial Public Class ArtikliForm
                     PopulateGrid()
                 End If
 
-                MyFrm.Close()
+                MyFrm.Dispose()
 
 
             Case "17"
