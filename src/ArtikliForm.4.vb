@@ -150,7 +150,7 @@ Partial Public Class ArtikliForm
                     End If
                     ' The bytes are taken from the stream before it is closed. Each size gets
                     ' a new MemoryStream because the previous one is disposed.
-                    nizbajtova2 = Stream.GetBuffer
+                    nizbajtova2 = Stream.ToArray
                     Stream.Close()
                     Stream.Dispose()
                     bmp.Dispose()
@@ -168,7 +168,7 @@ Partial Public Class ArtikliForm
                     Else
                         image.Save(Stream, System.Drawing.Imaging.ImageFormat.Png)
                     End If
-                    nizbajtova2 = Stream.GetBuffer
+                    nizbajtova2 = Stream.ToArray
                     Stream.Close()
                     Stream.Dispose()
                     bmp.Dispose()
@@ -188,7 +188,7 @@ Partial Public Class ArtikliForm
                 Else
                     image.Save(Stream, System.Drawing.Imaging.ImageFormat.Png)
                 End If
-                nizbajtova3 = Stream.GetBuffer
+                nizbajtova3 = Stream.ToArray
                 Stream.Close()
                 Stream.Dispose()
                 bmp2.Dispose()
@@ -207,7 +207,7 @@ Partial Public Class ArtikliForm
                 Else
                     image.Save(Stream, System.Drawing.Imaging.ImageFormat.Png)
                 End If
-                nizbajtova4 = Stream.GetBuffer
+                nizbajtova4 = Stream.ToArray
                 Stream.Close()
                 Stream.Dispose()
                 bmp3.Dispose()

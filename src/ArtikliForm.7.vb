@@ -165,9 +165,10 @@ Partial Public Class ArtikliForm
                     imgDest.Save(memStream, Imaging.ImageFormat.Png)
                 End If
 
-                Slika = memStream.GetBuffer
+                Slika = memStream.ToArray
                 memStream.Close()
                 memStream.Dispose()
+                myBMP.Dispose()
             Else
                 visina = 1
                 myBMP = New Bitmap(CInt(imgArtikal.Image.Width / visina), CInt(imgArtikal.Image.Height / visina))
@@ -182,9 +183,10 @@ Partial Public Class ArtikliForm
                     imgDest.Save(memStream, Imaging.ImageFormat.Png)
                 End If
 
-                Slika = memStream.GetBuffer
+                Slika = memStream.ToArray
                 memStream.Close()
                 memStream.Dispose()
+                myBMP.Dispose()
             End If
 
             ' The previous stream was closed in both branches above, so each size needs a new one.
@@ -202,9 +204,10 @@ Partial Public Class ArtikliForm
                 imgDest.Save(memStream, Imaging.ImageFormat.Png)
             End If
 
-            SlikaIcon = memStream.GetBuffer
+            SlikaIcon = memStream.ToArray
             memStream.Close()
             memStream.Dispose()
+            myBMP.Dispose()
 
             memStream = New MemoryStream()
             visina = imgArtikal.Image.Width / 50
@@ -220,9 +223,10 @@ Partial Public Class ArtikliForm
                 imgDest.Save(memStream, Imaging.ImageFormat.Png)
             End If
 
-            SlikaIconSmall = memStream.GetBuffer
+            SlikaIconSmall = memStream.ToArray
             memStream.Close()
             memStream.Dispose()
+            myBMP.Dispose()
 
             ' The files are written only after all three copies are encoded, under the code, the
             ' code with "_Large" and the code with "_TS".
