@@ -187,6 +187,7 @@ Public Class ArtikliKategorijeForm
         ' The view wraps the shared cache table, so rows saved through the cache show in the grid
         ' without rebinding.
         dvGrupe = New DataView(classArtikliKategorije.cacheGrupeArtikala)
+        dvGrupe.RowFilter = myFilterGrupe
 
         GCGrupe.DataSource = dvGrupe
 
@@ -298,6 +299,8 @@ Public Class ArtikliKategorijeForm
         ceAGP_Aktivno.Checked = True
         Me.ceAGP_MARZA.EditValue = FMDec(0, gZ)
         Me.ceAGP_GRANICAKOLICINE.EditValue = 0
+        Me.txtAGP_LYONESS.Text = String.Empty
+        Me.ceAGP_Web.Checked = False
 
     End Sub
 
@@ -440,7 +443,7 @@ Public Class ArtikliKategorijeForm
         textBrick2 = e.Graph.DrawString(GetFirma.FirmaIme, Color.Black, (New RectangleF(0, 0, 150, 25)), 0)
         textBrick2.Font = New Font("Tahoma", 8.25, FontStyle.Regular)
 
-        textBrick.StringFormat = New BrickStringFormat(StringAlignment.Near)
+        textBrick2.StringFormat = New BrickStringFormat(StringAlignment.Near)
     End Sub
 
     Private Sub SnimiGrupu()
@@ -639,12 +642,14 @@ Public Class ArtikliKategorijeForm
             Try
                 If DT.Columns.Contains("AGP_NAZIV") = False Then
                     MsgBox("Ne postoji kolona AGP_NAZIV", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "UPOZORENJE")
+                    SetHourGlass(False)
                     Exit Sub
                 End If
                 ' When Nacin is 0, the category column is required as well as the name column.
                 If Nacin = 0 Then
                     If DT.Columns.Contains("AGP_KATEGORIJA") = False Then
                         MsgBox("Ne postoji kolona AGP_KATEGORIJA", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "UPOZORENJE")
+                        SetHourGlass(False)
                         Exit Sub
                     End If
                 End If
@@ -673,6 +678,12 @@ Public Class ArtikliKategorijeForm
                     SetHourGlass(False)
                     GlobalServiceMessage("ExcellCallBack_ArtikliGrupe_ImportExcel_Novi", ex.ToString)
                     Exit Sub
+                Finally
+                    If ws.State = ServiceModel.CommunicationState.Faulted Then
+                        ws.Abort()
+                    Else
+                        ws.Close()
+                    End If
                 End Try
 
 
