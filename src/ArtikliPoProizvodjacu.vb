@@ -6,6 +6,7 @@ Imports DevExpress.XtraGrid.Views.Grid
 
 Public Class ArtikliPoProizvodjacu
     Friend myVS As VrsteSkladista
+    Private pocetniVS As VrsteSkladista
     Private selektGrupa As GridCheckMarkSelection
     Private selektSklad As GridCheckMarkSelection
     Private selektProizv As GridCheckMarkSelection
@@ -32,6 +33,7 @@ Public Class ArtikliPoProizvodjacu
     Private Sub ArtikliPoProizvodjacu_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         SetHourGlass(True)
         isLoading = True
+        pocetniVS = Me.myVS
 
         Resursi()
         PopulateTriGrida()
@@ -362,10 +364,12 @@ Public Class ArtikliPoProizvodjacu
     Private Sub chkSvaSkladista_CheckedChanged(sender As Object, e As EventArgs) Handles chkSvaSkladista.CheckedChanged
         If Me.isLoading Then Exit Sub
 
-        ' Checking or unchecking the box both set all warehouses. Nothing here sets the earlier
-        ' warehouse type again.
-        If Me.myVS <> VrsteSkladista.SvaSkladista Then
+        ' Checking the box sets all warehouses. Unchecking it sets the warehouse type the form
+        ' was opened with again.
+        If chkSvaSkladista.Checked Then
             Me.myVS = VrsteSkladista.SvaSkladista
+        Else
+            Me.myVS = pocetniVS
         End If
 
         PopulateTriGrida()
