@@ -20,6 +20,7 @@ Public Class AutoFakturePregledForm
     ''' </summary>
     Private Sub AutoFakturePregledForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         isLoading = True
+        LoadUserSettings()
         PopulateComboOpcije()
         Resursi()
         PopulateGrid()
