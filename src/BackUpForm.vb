@@ -15,7 +15,13 @@ Public Class BackUpForm
             Dim MyTask As New ProcessCustomerInfoDelegate(AddressOf CallService)
             ' CallService runs on a thread-pool thread. The message and Close do not wait for it,
             ' so the form may be closed before the backup is requested.
-            MyTask.BeginInvoke(Nothing, Nothing)
+            MyTask.BeginInvoke(Sub(ar)
+                                   Try
+                                       MyTask.EndInvoke(ar)
+                                   Catch ex As Exception
+                                       WarningMessage(LR(411) & " " & ex.GetBaseException().Message)
+                                   End Try
+                               End Sub, Nothing)
 
             OKMessage(LR(2231))
             Close()
@@ -43,10 +49,16 @@ Public Class BackUpForm
         End If
 
         Dim WS As New CloudDocumentManager.CloudDocumentManagerClient
-        WS.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
-        WS.ClientCredentials.UserName.Password = gAutoLoginPassword
-        WS.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudDocumentManager"))
-        WS.BackUpDataBaseXMLAsync(gFirmaGUID, GetFirma.FirmaIme)
+        Try
+            WS.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+            WS.ClientCredentials.UserName.Password = gAutoLoginPassword
+            WS.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudDocumentManager"))
+            WS.BackUpDataBaseXML(gFirmaGUID, GetFirma.FirmaIme)
+            WS.Close()
+        Catch
+            WS.Abort()
+            Throw
+        End Try
     End Sub
 
 End Class
