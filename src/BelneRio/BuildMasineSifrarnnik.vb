@@ -234,7 +234,7 @@ Public Class BuildMasineSifrarnnik
         If Not btnIzmjeni.Enabled Then Exit Sub
 
         Dim sifra As String = NullToPrazno(GView.GetRowCellValue(GView.FocusedRowHandle, col_MasinaID))
-        If sifra = "" Then Exit Sub
+        If sifra = "" Or GView.FocusedRowHandle < 0 Then Exit Sub
         ClearFields()
 
         LockBasicWindow(True)
@@ -320,6 +320,8 @@ Public Class BuildMasineSifrarnnik
         Catch ex As Exception
             WarningMessage(strError & " " & ex.ToString)
             Exit Sub
+        Finally
+            If myServiceLine.State <> System.ServiceModel.CommunicationState.Closed Then myServiceLine.Abort()
         End Try
         ' Brisi and Snimi treat DataSource as this DataTable and add or remove its rows directly.
         ' Binding any other source here breaks them.
@@ -363,6 +365,8 @@ Public Class BuildMasineSifrarnnik
         Catch ex As Exception
             WarningMessage(strPoruka & " " & ex.ToString)
             Exit Sub
+        Finally
+            If myServiceLine.State <> System.ServiceModel.CommunicationState.Closed Then myServiceLine.Abort()
         End Try
 
         ' The local row is removed only after the service reports no error, so the grid follows
@@ -429,16 +433,22 @@ Public Class BuildMasineSifrarnnik
         Try
             ' isNew tells the service to insert rather than update.
             strError = myServiceLine.Masine_Snimi(gFirmaGUID, isNew, Drow_DS(GridRows, True))
+            myServiceLine.Close()
             If Not String.IsNullOrWhiteSpace(strError) Then
                 WarningMessage(strError)
+                If Not isNew Then GridRows.RejectChanges()
                 Exit Sub
             End If
         Catch ex As System.Net.WebException
             GlobalServiceMessage("BuildMasineSifrarnik-Snimi", ex.ToString)
+            If Not isNew Then GridRows.RejectChanges()
             Exit Sub
         Catch ex As Exception
             WarningMessage(strPoruka & " " & ex.ToString)
+            If Not isNew Then GridRows.RejectChanges()
             Exit Sub
+        Finally
+            If myServiceLine.State <> System.ServiceModel.CommunicationState.Closed Then myServiceLine.Abort()
         End Try
 
         If isNew Then
