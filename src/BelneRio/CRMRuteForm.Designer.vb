@@ -452,7 +452,7 @@ Partial Class CRMRuteForm
         Me.xTC.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
-        Me.xTC.Location = New System.Drawing.Point(74, 88)
+        Me.xTC.Location = New System.Drawing.Point(12, 88)
         Me.xTC.Name = "xTC"
         Me.xTC.SelectedTabPage = Me.xTP1
         Me.xTC.Size = New System.Drawing.Size(995, 568)
