@@ -88,7 +88,11 @@ Public Class CRMRuteForm
             dsSource = ws.ListaSvihRuta(gFirmaGUID)
             ws.Close()
         Catch exg As Exception
-
+            ws.Abort()
+            WarningMessage(exg.ToString)
+            ButtonsEnabled()
+            SetHourGlass(False)
+            Exit Sub
         End Try
 
         Try
@@ -105,7 +109,7 @@ Public Class CRMRuteForm
             dsSource.Relations.Add(RelacijA)
             GCC.DataSource = dsSource.Tables("Zaglavlja")
         Catch ex As Exception
-
+            WarningMessage(ex.ToString)
         End Try
 
         ButtonsEnabled()
@@ -366,7 +370,7 @@ Public Class CRMRuteForm
         End If
 
         If PopupMsg = "" Then
-            If dsSource.Tables("Zaglavlja").Rows.Count > 0 Then
+            If dsSource.Tables("Zaglavlja") IsNot Nothing AndAlso dsSource.Tables("Zaglavlja").Rows.Count > 0 Then
                 DV = dsSource.Tables("Zaglavlja").Copy.DefaultView
                 ' Checks for another route with the same representative, day and week. Dan is
                 ' stored 1-based, hence SelectedIndex + 1. Single quotes are doubled so the code
@@ -607,6 +611,7 @@ Public Class CRMRuteForm
                 End If
 
                 OrgJedForma.Close()
+                OrgJedForma.Dispose()
             End If
         Else
             Me.lbnObrJed.Text = ""
