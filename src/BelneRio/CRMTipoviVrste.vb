@@ -185,7 +185,7 @@ Public Class CRMTipoviVrste
         focused = 0
         id = CInt(GVVrste.GetRowCellValue(GVVrste.FocusedRowHandle, colVR_ID))
 
-        If myID <> 0 Then
+        If id <> 0 Then
             ShowYesNo(LR(2362, -1) & " " & id & " - " & GVVrste.GetRowCellValue(GVVrste.FocusedRowHandle, colVR_NAZIV), "", LR(21, -1), False)
             ' 0 means the user answered No.
             If gYesNo = 0 Then Exit Sub
