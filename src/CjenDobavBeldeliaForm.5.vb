@@ -261,11 +261,11 @@ Partial Public Class CjenDobavBeldeliaForm
 
         klasaArtikal = New classArtikal(Sifra)
         grupa = klasaArtikal.Grupa
-        ' The arithmetic is UlaznaCijenaBezPDVa * PopustUkupno / 100, rounded to gNC decimals, so
-        ' 200 and 90 give 180. With no positive discount the net price stays as it is.
+        ' The arithmetic is UlaznaCijenaBezPDVa less UlaznaCijenaBezPDVa * PopustUkupno / 100, rounded to gNC decimals, so
+        ' 200 and 10 give 180. With no positive discount the net price stays as it is.
         mojPop = New classPolitike.classPopust(gvCjeneDobavljaca.GetFocusedRowCellValue(colCD_DOBAVLJAC), Sifra, Now, "", klasaArtikal.ProizvId, klasaArtikal.Marka, klasaArtikal.Grupa, klasaArtikal.Rang, 1, 1, 1, UlaznaCijenaBezPDVa, 0, 0)
         If mojPop.PopustUkupno > 0 Then
-            oPopustZaNC = FMDec((UlaznaCijenaBezPDVa * mojPop.PopustUkupno) / 100, gNC)
+            oPopustZaNC = FMDec(UlaznaCijenaBezPDVa - (UlaznaCijenaBezPDVa * mojPop.PopustUkupno) / 100, gNC)
         Else : oPopustZaNC = FMDec(UlaznaCijenaBezPDVa, gNC)
         End If
 

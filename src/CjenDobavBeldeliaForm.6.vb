@@ -171,7 +171,7 @@ Partial Public Class CjenDobavBeldeliaForm
                         zaGrupu = A.Grupa
                         Dim G As New classPolitike.classPopust(gvCjeneDobavljaca.GetRowCellValue(i, colCD_DOBAVLJAC), SifraLineWin, Now, "", A.ProizvId, A.Marka, A.Grupa, A.Rang, 1, iSklad, SkladisteCijena, pCijenaUlaz, 0, 0)
                         If G.PopustUkupno > 0 Then
-                            NovaCijenaBezNC = FMDec(((pCijenaUlaz * G.PopustUkupno) / 100), gNC)
+                            NovaCijenaBezNC = FMDec(pCijenaUlaz - ((pCijenaUlaz * G.PopustUkupno) / 100), gNC)
                         Else
                             NovaCijenaBezNC = FMDec(pCijenaUlaz, gNC)
                         End If
@@ -250,7 +250,7 @@ Partial Public Class CjenDobavBeldeliaForm
         zaGrupu = A.Grupa
         Dim G As New classPolitike.classPopust(puniCjenownikRow("CD_DOBAVLJAC"), SifraLineWin, Now, "", A.ProizvId, A.Marka, A.Grupa, A.Rang, 1, iSklad, SkladisteCijena, pCijenaUlaz, 0, 0)
         If G.PopustUkupno > 0 Then
-            NovaCijenaBezNC = FMDec(((pCijenaUlaz * G.PopustUkupno) / 100), gNC)
+            NovaCijenaBezNC = FMDec(pCijenaUlaz - ((pCijenaUlaz * G.PopustUkupno) / 100), gNC)
         Else
             NovaCijenaBezNC = FMDec(pCijenaUlaz, gNC)
         End If

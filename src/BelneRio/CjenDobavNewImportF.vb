@@ -151,12 +151,12 @@ Public Class CjenDobavNewImportF
         Dim columnCount As Integer = dataRange.ColumnCount
         Dim rowCount As Integer = dataRange.RowCount
 
-        ' A column whose cells do not all share the type of the range's first cell becomes String,
+        ' A column whose data cells do not all share the type of its first data cell becomes String,
         ' so mixed columns export as text instead of failing conversion.
         For i As Integer = 0 To columnCount - 1
-            Dim CellType As CellValueType = dataRange(0, i).Value.Type
+            Dim CellType As CellValueType = dataRange(1, i).Value.Type
 
-            For k As Integer = 1 To rowCount - 1
+            For k As Integer = 2 To rowCount - 1
                 If CellType <> dataRange(k, i).Value.Type Then
                     dtExcel.Columns(i).DataType = GetType(String)
                     Exit For
@@ -337,13 +337,13 @@ Public Class CjenDobavNewImportF
                                                      artikal.ProizvId, artikal.Marka, artikal.Grupa, artikal.Rang, 1, vrsta, SkladisteCijena, 0D, 0D, 0D)
 
                             If (hs.Contains("Nabavna cijena")) Then
-                                cjena = CDec(.Rows(i).Item(hs("Nabavna cijena").ToString()))
+                                cjena = If(IsDBNull(.Rows(i).Item(hs("Nabavna cijena").ToString())), 0@, CDec(.Rows(i).Item(hs("Nabavna cijena").ToString())))
                             Else
                                 cjena = 0@
                             End If
 
                             If pds.PopustUkupno > 0 Then
-                                mpcBezPdv = FMDec((cjena * pds.PopustUkupno) / 100, gNC)
+                                mpcBezPdv = FMDec(cjena - (cjena * pds.PopustUkupno) / 100, gNC)
                             Else
                                 mpcBezPdv = FMDec(cjena, gNC)
                             End If
@@ -356,10 +356,11 @@ Public Class CjenDobavNewImportF
                                 If mpcBezPdv < red("CD_NCNeto") Then
                                     red("CD_NCNETO") = mpcBezPdv
                                     red("CD_DATUM") = Now
+                                    BrojArtikalaKojimaJeSMojomNCManjaOdDogovorene += 1
                                     sbDodaniArtikli.Append(sifraArtikla & ", ")
                                 End If
 
-                                If CDec(red("CD_NC")) <> CDec(.Rows(i).Item("NCNeto")) Then
+                                If CDec(red("CD_NC")) <> cjena Then
                                     red("CD_DATUM") = Now
                                     red("CD_PROMJENANC") = cjena - red("CD_NC")
                                     red("CD_STARANC") = red("CD_NC")
@@ -425,7 +426,7 @@ Public Class CjenDobavNewImportF
                             BrojArtikalaAC += 1
 
                             If (hs.Contains("Nabavna cijena")) Then
-                                cjena = CDec(.Rows(i).Item(hs("Nabavna cijena").ToString()))
+                                cjena = If(IsDBNull(.Rows(i).Item(hs("Nabavna cijena").ToString())), 0@, CDec(.Rows(i).Item(hs("Nabavna cijena").ToString())))
                             Else
                                 cjena = 0@
                             End If
@@ -463,9 +464,9 @@ Public Class CjenDobavNewImportF
                         red2("CD_ZT") = 0D
 
                         If (hs.Contains("Nabavna cijena")) Then
-                            cjena = .Rows(i).Item(hs("Nabavna cijena").ToString())
-                            red2("CD_NC") = .Rows(i).Item(hs("Nabavna cijena").ToString())
-                            red2("CD_NCNETO") = .Rows(i).Item(hs("Nabavna cijena").ToString())
+                            cjena = If(IsDBNull(.Rows(i).Item(hs("Nabavna cijena").ToString())), 0@, CDec(.Rows(i).Item(hs("Nabavna cijena").ToString())))
+                            red2("CD_NC") = cjena
+                            red2("CD_NCNETO") = cjena
                         Else
                             cjena = 0@
                             red2("CD_NC") = 0D
@@ -729,6 +730,7 @@ Public Class CjenDobavNewImportF
 
         Dim red As DataRow
         Dim opisArtikla = String.Empty
+        importDT.Clear()
         For i = 0 To postojeciCjenDobavDT.Rows.Count - 1
 
             red = importDT.NewRow
