@@ -480,12 +480,13 @@ Public Class KnjigaRokovaForm
     End Sub
 
     ''' <summary>
-    ''' STAID is not used to find the row. The date goes into whichever item row has focus when the
-    ''' single form reports back.
+    ''' The date goes into the item row whose id matches STAID.
     ''' </summary>
     Private Sub RokCallBack(ByVal STAID As Integer, ByVal ROK As String)
         Try
-            GVSTA.SetFocusedRowCellValue(colSTAROK, ROK)
+            For i = 0 To GVSTA.RowCount - 1
+                If NullToNula(GVSTA.GetRowCellValue(i, colSTAID)) = STAID Then GVSTA.SetRowCellValue(i, colSTAROK, ROK) : Exit For
+            Next
         Catch
         End Try
 

@@ -48,6 +48,7 @@ Public Class DnevnaKontrolaRokova
 
             svc.Close()
         Catch ex As Exception
+            svc.Abort()
             GlobalServiceMessage("DnevnaKontrolaROkova-PopulateGRID", ex.ToString)
             Exit Sub
         End Try
@@ -155,9 +156,15 @@ Public Class DnevnaKontrolaRokova
     Private Sub RokCallBack(ByVal STAID As Integer, ByVal ROK As String)
 
         Try
-            ' The new expiry goes to the row focused when the callback runs. Any failure leaves
+            ' The new expiry goes to the row whose id matches STAID. Any failure leaves
             ' the grid unchanged.
-            GVFAZ.SetFocusedRowCellValue(colRMS_ROK, ROK)
+            For i = 0 To GVFAZ.RowCount - 1
+                Dim rowId = GVFAZ.GetRowCellValue(i, colRMS_ID)
+                If IsNumeric(rowId) AndAlso CInt(rowId) = STAID Then
+                    GVFAZ.SetRowCellValue(i, colRMS_ROK, ROK)
+                    Exit For
+                End If
+            Next
         Catch ex As Exception
 
         End Try
