@@ -125,6 +125,8 @@ Public Class ExtraPrintForm
         Catch ex As Exception
             WarningMessage(ex.ToString)
             Exit Sub
+        Finally
+            Client.Abort()
         End Try
 
         GControl.DataSource = ds.Tables(0)
@@ -153,6 +155,8 @@ Public Class ExtraPrintForm
         Catch ex As Exception
             WarningMessage(ex.ToString)
             Exit Sub
+        Finally
+            Client.Abort()
         End Try
 
 
@@ -200,6 +204,8 @@ Public Class ExtraPrintForm
         Catch ex As Exception
             WarningMessage(ex.ToString)
             Exit Sub
+        Finally
+            Client.Abort()
         End Try
 
 
@@ -455,6 +461,8 @@ Public Class ExtraPrintForm
                 Catch ex As Exception
                     WarningMessage(ex.ToString)
                     Exit Sub
+                Finally
+                    Client.Abort()
                 End Try
 
                 ' If several rows come back, the last one wins.
@@ -504,16 +512,18 @@ Public Class ExtraPrintForm
                     Catch ex As Exception
                         WarningMessage(ex.ToString)
                         Exit Sub
+                    Finally
+                        Client.Abort()
                     End Try
-                End If
 
-                ' Removes the row from the bound table instead of reloading from the service.
-                ' Focus then moves to the row above, unless the deleted row was the first.
-                GControl.DataSource.Rows.Remove(GView.GetDataRow(RowHandle))
-                If RowHandle > 0 And GView.RowCount > 0 Then
-                    GView.ClearSelection()
-                    GView.SelectRow(RowHandle - 1)
-                    GView.FocusedRowHandle = RowHandle - 1
+                    ' Removes the row from the bound table instead of reloading from the service.
+                    ' Focus then moves to the row above, unless the deleted row was the first.
+                    GControl.DataSource.Rows.Remove(GView.GetDataRow(RowHandle))
+                    If RowHandle > 0 And GView.RowCount > 0 Then
+                        GView.ClearSelection()
+                        GView.SelectRow(RowHandle - 1)
+                        GView.FocusedRowHandle = RowHandle - 1
+                    End If
                 End If
             End If
         End If
@@ -680,6 +690,8 @@ Public Class ExtraPrintForm
             Catch ex As Exception
                 WarningMessage(ex.ToString)
                 Exit Sub
+            Finally
+                Client.Abort()
             End Try
 
             ds.Dispose()
