@@ -38,6 +38,7 @@ Public Class FaktureWizardStavki
         Call Resursi()
         Call PopulateGridova()
         Call PopulateComboOpcije()
+        Call LoadUserSettings()
         isLoading = False
 
     End Sub
@@ -121,7 +122,7 @@ Public Class FaktureWizardStavki
         selektRang.CheckMarkColumn.OptionsFilter.AllowAutoFilter = False
     End Sub
 
-    Private Sub GControl_ProcessGridKey(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles GCProizvodjaci.ProcessGridKey, GCGrupe.ProcessGridKey, GCMarka.ProcessGridKey, GCBrend.ProcessGridKey, _
+    Private Sub GControl_ProcessGridKey(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles GCProizvodjaci.ProcessGridKey, GCGrupe.ProcessGridKey, GCMarka.ProcessGridKey, GCBrend.ProcessGridKey, GCUvoznik.ProcessGridKey, _
                                                                                                                             GCRang.ProcessGridKey
         ' Enter moves focus on like Tab, since the views do not use the Tab key themselves.
         If e.KeyData = Keys.Enter Then
@@ -240,6 +241,7 @@ Public Class FaktureWizardStavki
         Dim returnMessage As String = ""
         'Populate
         returnMessage = classServisiRM.Fakture_StavkeWizard(myKupac, myNaDan, mySklad, myVS, myVD, MyProizvodjaci, MyUvoznici, MyGrupe, MyMarke, MyBrendovi, MyRang, uZag, ceSamoArtikliKojeJeKupovao.Checked)
+        SetHourGlass(False)
 
         ' A non-empty message means the service refused, so the dialog stays open and the callback
         ' is not run.
