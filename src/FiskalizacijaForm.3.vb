@@ -77,7 +77,11 @@ Partial Public Class FiskalizacijaForm
 			WarningMessage(ex.ToString())
 			Exit Sub
 		Finally
-			CService.Close()
+			If CService.State = System.ServiceModel.CommunicationState.Faulted Then
+				CService.Abort()
+			Else
+				CService.Close()
+			End If
 		End Try
 
 		' These renames give the table the F1..F4 names of the tables this form builds for
@@ -147,7 +151,11 @@ Partial Public Class FiskalizacijaForm
 			WarningMessage(ex.ToString())
 			Exit Sub
 		Finally
-			CService.Close()
+			If CService.State = System.ServiceModel.CommunicationState.Faulted Then
+				CService.Abort()
+			Else
+				CService.Close()
+			End If
 		End Try
 
 		ds.Tables(0).AcceptChanges()
@@ -434,7 +442,11 @@ Partial Public Class FiskalizacijaForm
 			Exit Sub
 
 		Finally
-			CService.Close()
+			If CService.State = System.ServiceModel.CommunicationState.Faulted Then
+				CService.Abort()
+			Else
+				CService.Close()
+			End If
 		End Try
 
 		' The grid gets a copy of the table, so disposing the DataSet afterwards does not take the

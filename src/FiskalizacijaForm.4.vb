@@ -202,8 +202,13 @@ Partial Public Class FiskalizacijaForm
             WarningMessage(ex.ToString)
             Exit Sub
         Finally
-            ' Finally closes the client on every path, including both Exit Sub branches above.
-            LocBLClient.Close()
+            ' Finally closes the client (aborts it when faulted) on every path, including both Exit
+            ' Sub branches above.
+            If LocBLClient.State = System.ServiceModel.CommunicationState.Faulted Then
+                LocBLClient.Abort()
+            Else
+                LocBLClient.Close()
+            End If
         End Try
 
         ' The first table must hold at least one row. Rows(0) is read outside the Try, so an empty
@@ -297,9 +302,10 @@ Partial Public Class FiskalizacijaForm
             Dim diar1 As IO.DirectoryInfo() = di.GetDirectories
 
             For Each dra In diar1
-                ' The first folder whose name starts with the value wins. If none match, myValue
-                ' keeps the bare prefix, the path below will not exist, and the message is shown.
-                If dra.Name.StartsWith(myValue) Then
+                ' The first folder whose name is the value or starts with it followed by a space
+                ' wins. If none match, myValue keeps the bare number, the path below will not
+                ' exist, and the message is shown.
+                If dra.Name = myValue OrElse dra.Name.StartsWith(myValue & " ") Then
                     myValue = dra.Name
                     Exit For
                 End If

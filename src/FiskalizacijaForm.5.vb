@@ -58,9 +58,9 @@ Partial Public Class FiskalizacijaForm
             Dim MyDirs As DirectoryInfo() = DD.GetDirectories
 
             For Each MyDir In MyDirs
-                ' This is a prefix match, so any folder whose name starts with the shortened
-                ' number counts as existing.
-                If MyDir.Name.StartsWith(UG) Then
+                ' A folder counts as existing when its name is the shortened number or starts
+                ' with it followed by a space.
+                If MyDir.Name = UG OrElse MyDir.Name.StartsWith(UG & " ") Then
                     UGN = MyDir.Name
                     Exit For
                 End If
@@ -129,15 +129,15 @@ Partial Public Class FiskalizacijaForm
             REC.RtfText = REC.RtfText.Replace("[BROJ]", UGN)
             REC.RtfText = REC.RtfText.Replace("[YY]", VB.Year(VB.Now).ToString)
             REC.RtfText = REC.RtfText.Replace("[DATUM]", FormatDateTime(VB.Now, DateFormat.ShortDate))
-            REC.RtfText = REC.RtfText.Replace("[FIRMA]", PO.Naziv)
-            REC.RtfText = REC.RtfText.Replace("[GRAD]", PO.GradIme)
+            REC.RtfText = REC.RtfText.Replace("[FIRMA]", RtfTekst(PO.Naziv))
+            REC.RtfText = REC.RtfText.Replace("[GRAD]", RtfTekst(PO.GradIme))
             ' Optional fields are replaced only when non-empty. Otherwise the bracketed token
             ' stays visible in the saved document.
-            If NullToPrazno(PO.Ulica) <> "" Then REC.RtfText = REC.RtfText.Replace("[ADRESA]", PO.Ulica)
+            If NullToPrazno(PO.Ulica) <> "" Then REC.RtfText = REC.RtfText.Replace("[ADRESA]", RtfTekst(PO.Ulica))
             If NullToPrazno(PO.JIB) <> "" Then REC.RtfText = REC.RtfText.Replace("[JIB]", PO.JIB)
             If NullToPrazno(PO.BankaRacun) <> "" Then REC.RtfText = REC.RtfText.Replace("[RACUN]", PO.BankaRacun)
-            If NullToPrazno(PO.BankaNaziv) <> "" Then REC.RtfText = REC.RtfText.Replace("[BANKA]", PO.BankaNaziv)
-            If NullToPrazno(PO.Direktor) <> "" Then REC.RtfText = REC.RtfText.Replace("[DIREKTOR]", PO.Direktor)
+            If NullToPrazno(PO.BankaNaziv) <> "" Then REC.RtfText = REC.RtfText.Replace("[BANKA]", RtfTekst(PO.BankaNaziv))
+            If NullToPrazno(PO.Direktor) <> "" Then REC.RtfText = REC.RtfText.Replace("[DIREKTOR]", RtfTekst(PO.Direktor))
             REC.RtfText = REC.RtfText.Replace("[UREDJAJ]", TMODE)
             REC.RtfText = REC.RtfText.Replace("[IBFU]", IBFU)
             REC.SaveDocument()
@@ -146,13 +146,13 @@ Partial Public Class FiskalizacijaForm
             REC.RtfText = REC.RtfText.Replace("[BROJ]", UGN)
             REC.RtfText = REC.RtfText.Replace("[YY]", VB.Year(VB.Now).ToString)
             REC.RtfText = REC.RtfText.Replace("[DATUM]", FormatDateTime(VB.Now, DateFormat.ShortDate))
-            REC.RtfText = REC.RtfText.Replace("[FIRMA]", PO.Naziv)
-            REC.RtfText = REC.RtfText.Replace("[GRAD]", PO.GradIme)
-            If NullToPrazno(PO.Ulica) <> "" Then REC.RtfText = REC.RtfText.Replace("[ADRESA]", PO.Ulica)
+            REC.RtfText = REC.RtfText.Replace("[FIRMA]", RtfTekst(PO.Naziv))
+            REC.RtfText = REC.RtfText.Replace("[GRAD]", RtfTekst(PO.GradIme))
+            If NullToPrazno(PO.Ulica) <> "" Then REC.RtfText = REC.RtfText.Replace("[ADRESA]", RtfTekst(PO.Ulica))
             If NullToPrazno(PO.JIB) <> "" Then REC.RtfText = REC.RtfText.Replace("[JIB]", PO.JIB)
             If NullToPrazno(PO.BankaRacun) <> "" Then REC.RtfText = REC.RtfText.Replace("[RACUN]", PO.BankaRacun)
-            If NullToPrazno(PO.BankaNaziv) <> "" Then REC.RtfText = REC.RtfText.Replace("[BANKA]", PO.BankaNaziv)
-            If NullToPrazno(PO.Direktor) <> "" Then REC.RtfText = REC.RtfText.Replace("[DIREKTOR]", PO.Direktor)
+            If NullToPrazno(PO.BankaNaziv) <> "" Then REC.RtfText = REC.RtfText.Replace("[BANKA]", RtfTekst(PO.BankaNaziv))
+            If NullToPrazno(PO.Direktor) <> "" Then REC.RtfText = REC.RtfText.Replace("[DIREKTOR]", RtfTekst(PO.Direktor))
             REC.RtfText = REC.RtfText.Replace("[UREDJAJ]", TMODE)
             REC.RtfText = REC.RtfText.Replace("[IBFU]", IBFU)
             REC.SaveDocument()
@@ -161,13 +161,13 @@ Partial Public Class FiskalizacijaForm
             REC.RtfText = REC.RtfText.Replace("[BROJ]", UGN)
             REC.RtfText = REC.RtfText.Replace("[YY]", VB.Year(VB.Now).ToString)
             REC.RtfText = REC.RtfText.Replace("[DATUM]", FormatDateTime(VB.Now, DateFormat.ShortDate))
-            REC.RtfText = REC.RtfText.Replace("[FIRMA]", PO.Naziv)
-            REC.RtfText = REC.RtfText.Replace("[GRAD]", PO.GradIme)
-            If NullToPrazno(PO.Ulica) <> "" Then REC.RtfText = REC.RtfText.Replace("[ADRESA]", PO.Ulica)
+            REC.RtfText = REC.RtfText.Replace("[FIRMA]", RtfTekst(PO.Naziv))
+            REC.RtfText = REC.RtfText.Replace("[GRAD]", RtfTekst(PO.GradIme))
+            If NullToPrazno(PO.Ulica) <> "" Then REC.RtfText = REC.RtfText.Replace("[ADRESA]", RtfTekst(PO.Ulica))
             If NullToPrazno(PO.JIB) <> "" Then REC.RtfText = REC.RtfText.Replace("[JIB]", PO.JIB)
             If NullToPrazno(PO.BankaRacun) <> "" Then REC.RtfText = REC.RtfText.Replace("[RACUN]", PO.BankaRacun)
-            If NullToPrazno(PO.BankaNaziv) <> "" Then REC.RtfText = REC.RtfText.Replace("[BANKA]", PO.BankaNaziv)
-            If NullToPrazno(PO.Direktor) <> "" Then REC.RtfText = REC.RtfText.Replace("[DIREKTOR]", PO.Direktor)
+            If NullToPrazno(PO.BankaNaziv) <> "" Then REC.RtfText = REC.RtfText.Replace("[BANKA]", RtfTekst(PO.BankaNaziv))
+            If NullToPrazno(PO.Direktor) <> "" Then REC.RtfText = REC.RtfText.Replace("[DIREKTOR]", RtfTekst(PO.Direktor))
             REC.RtfText = REC.RtfText.Replace("[UREDJAJ]", TMODE)
             REC.RtfText = REC.RtfText.Replace("[IBFU]", IBFU)
             REC.SaveDocument()
@@ -182,6 +182,12 @@ Partial Public Class FiskalizacijaForm
         Catch
             Cursor.Current = Cursors.Default
             MsgBox("Greška kreiranje foldera/urneka!")
+        Finally
+            If REC IsNot Nothing Then
+                Me.Controls.Remove(REC)
+                REC.Dispose()
+                REC = Nothing
+            End If
         End Try
 
 
@@ -237,7 +243,11 @@ Partial Public Class FiskalizacijaForm
             WarningMessage(ex.ToString)
             Exit Sub
         Finally
-            client1.Close()
+            If client1.State = System.ServiceModel.CommunicationState.Faulted Then
+                client1.Abort()
+            Else
+                client1.Close()
+            End If
         End Try
 
         For I = 0 To DTH.Rows.Count - 1
@@ -381,7 +391,11 @@ Partial Public Class FiskalizacijaForm
             Catch ex As Exception
                 WarningMessage(ex.ToString)
             Finally
-                client1.Close()
+                If client1.State = System.ServiceModel.CommunicationState.Faulted Then
+                    client1.Abort()
+                Else
+                    client1.Close()
+                End If
             End Try
 
             If DSi.Tables.Count > 0 Then
@@ -440,7 +454,11 @@ Partial Public Class FiskalizacijaForm
                 WarningMessage(ex.ToString)
                 Exit Sub
             Finally
-                client1.Close()
+                If client1.State = System.ServiceModel.CommunicationState.Faulted Then
+                    client1.Abort()
+                Else
+                    client1.Close()
+                End If
             End Try
 
         End If

@@ -112,9 +112,9 @@ Partial Public Class FiskalizacijaForm
 
             For Each di In dr.GetDirectories()
 
-                ' A folder matches when its name merely starts with the contract number, and the
-                ' first match ends the search.
-                If di.Name.StartsWith(myUgovor) = True Then
+                ' A folder matches when its name is the contract number or starts with it followed
+                ' by a space, and the first match ends the search.
+                If di.Name = myUgovor OrElse di.Name.StartsWith(myUgovor & " ") = True Then
                     myPOSTOJECI = di.Name
                     Exit For
                 End If
@@ -141,10 +141,15 @@ Partial Public Class FiskalizacijaForm
             End If
         End If
 
-        ' From here on myPOSTOJECI holds the bare contract number, and myUgovor becomes the folder
-        ' name "number name". For example, "1234" and a name "ABC" give the folder "1234 ABC".
+        ' From here on myPOSTOJECI holds the bare contract number, and myUgovor becomes the confirmed
+        ' existing folder, otherwise the folder name "number name". For example, "1234" and a name "ABC" give the folder "1234 ABC".
+        Dim myPostojeciFolder As String = myPOSTOJECI
         myPOSTOJECI = myUgovor
-        myUgovor = myUgovor & " " & myPNAZIV
+        If gSkip = True Then
+            myUgovor = myPostojeciFolder
+        Else
+            myUgovor = myUgovor & " " & myPNAZIV
+        End If
 
 
         Dim myNovi_Template_Ugovora As String = myFolderParentSarajevo & myUgovor & "\" & myPOSTOJECI & " " & myPNAZIV & " Ugovor_o_kupoprodaji_distributer_kupac.docx"
@@ -168,7 +173,7 @@ Partial Public Class FiskalizacijaForm
             System.IO.File.Copy(myFolderParentSarajevo & Vrsta & ".docx", myNovi_TemplateServis_Ugovora)
 
             ' The editor control exists only while the contracts are filled; it is removed from
-            ' the form once both are saved.
+            ' the form and disposed once the filling ends.
             REC = New DevExpress.XtraRichEdit.RichEditControl()
 
             REC.Name = "REC"
@@ -218,14 +223,14 @@ Partial Public Class FiskalizacijaForm
                 REC.RtfText = REC.RtfText.Replace("[BROJ]", myPOSTOJECI)
                 REC.RtfText = REC.RtfText.Replace("[YY]", Year(Now).ToString)
                 REC.RtfText = REC.RtfText.Replace("[DATUM]", FormatDateTime(Now, vbShortDate))
-                REC.RtfText = REC.RtfText.Replace("[FIRMA]", classPartner.Naziv)
-                REC.RtfText = REC.RtfText.Replace("[GRAD]", classPartner.GradIme)
+                REC.RtfText = REC.RtfText.Replace("[FIRMA]", RtfTekst(classPartner.Naziv))
+                REC.RtfText = REC.RtfText.Replace("[GRAD]", RtfTekst(classPartner.GradIme))
 
 
                 ' Optional partner fields that are empty are not replaced, so their placeholders
                 ' stay visible in the saved contract.
                 If NullToPrazno(classPartner.Ulica) <> "" Then
-                    REC.RtfText = REC.RtfText.Replace("[ADRESA]", classPartner.Ulica)
+                    REC.RtfText = REC.RtfText.Replace("[ADRESA]", RtfTekst(classPartner.Ulica))
                 End If
 
 
@@ -238,11 +243,11 @@ Partial Public Class FiskalizacijaForm
                 End If
 
                 If NullToPrazno(classPartner.BankaNaziv) <> "" Then
-                    REC.RtfText = REC.RtfText.Replace("[BANKA]", classPartner.BankaNaziv)
+                    REC.RtfText = REC.RtfText.Replace("[BANKA]", RtfTekst(classPartner.BankaNaziv))
                 End If
 
                 If NullToPrazno(classPartner.Direktor) <> "" Then
-                    REC.RtfText = REC.RtfText.Replace("[DIREKTOR]", classPartner.Direktor)
+                    REC.RtfText = REC.RtfText.Replace("[DIREKTOR]", RtfTekst(classPartner.Direktor))
                 End If
 
                 REC.RtfText = REC.RtfText.Replace("[UREDJAJ]", myTipUredjajaIBFU)
@@ -260,12 +265,12 @@ Partial Public Class FiskalizacijaForm
             REC.RtfText = REC.RtfText.Replace("[BROJ]", myPOSTOJECI)
             REC.RtfText = REC.RtfText.Replace("[YY]", Year(Now).ToString)
             REC.RtfText = REC.RtfText.Replace("[DATUM]", FormatDateTime(Now, vbShortDate))
-            REC.RtfText = REC.RtfText.Replace("[FIRMA]", classPartner.Naziv)
-            REC.RtfText = REC.RtfText.Replace("[GRAD]", classPartner.GradIme)
+            REC.RtfText = REC.RtfText.Replace("[FIRMA]", RtfTekst(classPartner.Naziv))
+            REC.RtfText = REC.RtfText.Replace("[GRAD]", RtfTekst(classPartner.GradIme))
 
 
             If NullToPrazno(classPartner.Ulica) <> "" Then
-                REC.RtfText = REC.RtfText.Replace("[ADRESA]", classPartner.Ulica)
+                REC.RtfText = REC.RtfText.Replace("[ADRESA]", RtfTekst(classPartner.Ulica))
             End If
 
 
@@ -278,11 +283,11 @@ Partial Public Class FiskalizacijaForm
             End If
 
             If NullToPrazno(classPartner.BankaNaziv) <> "" Then
-                REC.RtfText = REC.RtfText.Replace("[BANKA]", classPartner.BankaNaziv)
+                REC.RtfText = REC.RtfText.Replace("[BANKA]", RtfTekst(classPartner.BankaNaziv))
             End If
 
             If NullToPrazno(classPartner.Direktor) <> "" Then
-                REC.RtfText = REC.RtfText.Replace("[DIREKTOR]", classPartner.Direktor)
+                REC.RtfText = REC.RtfText.Replace("[DIREKTOR]", RtfTekst(classPartner.Direktor))
             End If
 
 
@@ -300,8 +305,31 @@ Partial Public Class FiskalizacijaForm
         Catch ex As Exception
             Cursor.Current = Cursors.Default
             MsgBox(ex.ToString)
+        Finally
+            If REC IsNot Nothing Then
+                Controls.Remove(REC)
+                REC.Dispose()
+                REC = Nothing
+            End If
         End Try
     End Sub
+
+    Private Function RtfTekst(Tekst As String) As String
+        If Tekst Is Nothing Then Return ""
+        Dim sb As New System.Text.StringBuilder()
+        For Each ch As Char In Tekst
+            Dim n As Integer = AscW(ch)
+            If ch = "\"c OrElse ch = "{"c OrElse ch = "}"c Then
+                sb.Append("\"c).Append(ch)
+            ElseIf n > 127 Then
+                If n > 32767 Then n -= 65536
+                sb.Append("\u").Append(n).Append("?"c)
+            Else
+                sb.Append(ch)
+            End If
+        Next
+        Return sb.ToString()
+    End Function
 
     ''' <summary>
     ''' Checks the form, saves the record through the CloudAlati service, then brings the grid in
@@ -320,19 +348,19 @@ Partial Public Class FiskalizacijaForm
         End If
 
         If txtIBFU.Text = "" Then
-            myMessage = LR(176, -1) & vbNewLine
+            If myMessage = "" Then myMessage = LR(176, -1) & vbNewLine
             myMessage = myMessage & " - " & lblIBFU.Text & vbNewLine
             myControl = txtIBFU
         End If
 
         If txtUgovor.Text = "" Then
-            myMessage = LR(176, -1) & vbNewLine
+            If myMessage = "" Then myMessage = LR(176, -1) & vbNewLine
             myMessage = myMessage & " - " & lblUgovor.Text & vbNewLine
             myControl = txtUgovor
         End If
 
         If deDatumFiskalizacije.Text = "" Then
-            myMessage = LR(176, -1) & vbNewLine
+            If myMessage = "" Then myMessage = LR(176, -1) & vbNewLine
             myMessage = myMessage & " - " & lblDatumFiskalizacije.Text & vbNewLine
             myControl = deDatumFiskalizacije
 
@@ -344,7 +372,7 @@ Partial Public Class FiskalizacijaForm
         Select Case cboStatus.EditValue
             Case "DE-FISKALIZOVAN", "PROSLIJEĐEN >"
                 If deDatumDefiskalizacije.Text = "" Then
-                    myMessage = LR(176, -1) & vbNewLine
+                    If myMessage = "" Then myMessage = LR(176, -1) & vbNewLine
                     myMessage = myMessage & " - " & lblDatumDefiskalizacije.Text & vbNewLine
                     myControl = deDatumDefiskalizacije
                 End If
@@ -380,7 +408,7 @@ Partial Public Class FiskalizacijaForm
         If txtServisNapomena.Text = "" Then
             If deServisDatum.Text.Trim <> "" Then
                 WarningMessage("Upisali ste Servisni Datum, a niste upisali Servisnu Napomenu.")
-                deServisDatum.Focus()
+                txtServisNapomena.Focus()
                 Exit Sub
             End If
         End If
@@ -426,7 +454,11 @@ Partial Public Class FiskalizacijaForm
         Finally
 
             ' Runs on every path, including the early exits after an error message.
-            c.Close()
+            If c.State = System.ServiceModel.CommunicationState.Faulted Then
+                c.Abort()
+            Else
+                c.Close()
+            End If
 
         End Try
 
