@@ -133,7 +133,7 @@ Public Class FrontDeskForm
     ' "0" is the all-types row and becomes the "%" wildcard for both parts. Any other value must
     ' have the form "tip|kat". For example, "3|7" gives tip "3" and kat "7". A value without "|"
     ' fails on splitarray(1).
-    If cboTipKat.EditValue = "0" Then
+    If cboTipKat.EditValue Is Nothing OrElse cboTipKat.EditValue = "0" Then
       myTip = "%"
       myKat = "%"
     Else
@@ -175,9 +175,11 @@ Public Class FrontDeskForm
 			End If
 
 		Catch myEx As System.Net.WebException
+			BL.Abort()
 			GlobalServiceMessage("FrontDeskForm-PopulateSC", myEx.ToString)
 			Exit Sub
 		Catch ex As Exception
+			BL.Abort()
 			WarningMessage("FrontDeskForm-PopulateSC: " & ex.ToString)
 			Exit Sub
 		End Try
@@ -235,7 +237,7 @@ Public Class FrontDeskForm
 			Dim newImage As Image
 			' Each room header gets one strip holding four icon slots, drawn at x = 0, 17, 34 and
 			' 51.
-			Dim combinedImage As New Bitmap(55, 16)
+			Dim combinedImage As New Bitmap(51 + MainForm.imlHotelStatusi.ImageSize.Width, 16)
 			Using graph As Graphics = Graphics.FromImage(combinedImage)
 
 				' A slot is left blank when its raw status is "0". The later icons keep their
@@ -266,6 +268,12 @@ Public Class FrontDeskForm
 			objBitmap.Save(objMemoryStream, System.Drawing.Imaging.ImageFormat.Png)
 			Dim rew As Byte() = objMemoryStream.GetBuffer()
 			objMemoryStream.Close()
+			combinedImage.Dispose()
+			pictureImage1.Dispose()
+			pictureImage2.Dispose()
+			pictureImage3.Dispose()
+			pictureImage4.Dispose()
+			pictureImage5.Dispose()
 
 			If rew IsNot Nothing Then
 				' The PNG bytes go into MySlika, which the Resources mapping below uses as the
@@ -313,9 +321,11 @@ Public Class FrontDeskForm
       BL.Close()
 
     Catch myEx As System.Net.WebException
+      BL.Abort()
       GlobalServiceMessage("FrontDeskForm-PopulateCboTipKat", myEx.ToString)
       Exit Sub
     Catch ex As Exception
+      BL.Abort()
       WarningMessage(ex.ToString)
       Exit Sub
     End Try
@@ -377,9 +387,11 @@ Public Class FrontDeskForm
       BL.Close()
 
     Catch myEx As System.Net.WebException
+      BL.Abort()
       GlobalServiceMessage("FrontDeskForm-PopulateCboGrupe", myEx.ToString)
       Exit Sub
     Catch ex As Exception
+      BL.Abort()
       WarningMessage(ex.ToString)
       Exit Sub
     End Try
@@ -1027,9 +1039,11 @@ Public Class FrontDeskForm
       BL.Close()
 
     Catch myEx As System.Net.WebException
+      BL.Abort()
       GlobalServiceMessage("FrontDeskForm-OnFolio", myEx.ToString)
       Exit Sub
     Catch ex As Exception
+      BL.Abort()
       WarningMessage("FrontDeskForm-OnFolio: " & ex.ToString)
       Exit Sub
     End Try
@@ -1062,9 +1076,11 @@ Public Class FrontDeskForm
       BL.Close()
 
     Catch myEx As System.Net.WebException
+      BL.Abort()
       GlobalServiceMessage("FrontDeskForm-OnFolio", myEx.ToString)
       Exit Sub
     Catch ex As Exception
+      BL.Abort()
       WarningMessage("FrontDeskForm-OnFolio: " & ex.ToString)
       Exit Sub
     End Try
@@ -1115,9 +1131,11 @@ Public Class FrontDeskForm
         BL.Close()
 
       Catch myEx As System.Net.WebException
+        BL.Abort()
         GlobalServiceMessage("FrontDeskForm-OnCheckoutGost", myEx.ToString)
         Exit Sub
       Catch ex As Exception
+        BL.Abort()
         WarningMessage("FrontDeskForm-OnCheckoutGost: " & ex.ToString)
         Exit Sub
       End Try
@@ -1150,9 +1168,11 @@ Public Class FrontDeskForm
 				BL.Close()
 
 			Catch myEx As System.Net.WebException
+				BL.Abort()
 				GlobalServiceMessage("FrontDeskForm-OnCheckoutSoba", myEx.ToString)
 				Exit Sub
 			Catch ex As Exception
+				BL.Abort()
 				WarningMessage("FrontDeskForm-OnCheckoutSoba: " & ex.ToString)
 				Exit Sub
 			End Try
@@ -1189,9 +1209,11 @@ Public Class FrontDeskForm
 				BL.Close()
 
 			Catch myEx As System.Net.WebException
+				BL.Abort()
 				GlobalServiceMessage("FrontDeskForm-OnCheckoutFirma", myEx.ToString)
 				Exit Sub
 			Catch ex As Exception
+				BL.Abort()
 				WarningMessage("FrontDeskForm-OnCheckoutFirma: " & ex.ToString)
 				Exit Sub
 			End Try
@@ -1228,9 +1250,11 @@ Public Class FrontDeskForm
         BL.Close()
 
       Catch myEx As System.Net.WebException
+        BL.Abort()
         GlobalServiceMessage("FrontDeskForm-OnCheckoutGrupa", myEx.ToString)
         Exit Sub
       Catch ex As Exception
+        BL.Abort()
         WarningMessage("FrontDeskForm-OnCheckoutGrupa: " & ex.ToString)
         Exit Sub
       End Try
@@ -1264,9 +1288,11 @@ Public Class FrontDeskForm
 			End If
 
 		Catch myEx As System.Net.WebException
+			BL.Abort()
 			GlobalServiceMessage("FrontDeskForm-PopulateSC", myEx.ToString)
 			Exit Sub
 		Catch ex As Exception
+			BL.Abort()
 			WarningMessage("FrontDeskForm-PopulateSC: " & ex.ToString)
 			Exit Sub
 		End Try
