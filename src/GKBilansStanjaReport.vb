@@ -18,12 +18,13 @@ Public Class GKBilansStanjaReport
         ZK_Client.Endpoint.Address = New ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudGK"))
 
         Try
-            ' If the call fails, the error is only shown and ds stays an empty DataSet, so the
-            ' table access below then throws.
+            ' If the call fails, the error is shown and the report is left empty.
             ds = ZK_Client.GK_BilansStanja(gFirmaGUID, Datum)
             ZK_Client.Close()
         Catch ex As Exception
+            ZK_Client.Abort()
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         ' The names must match the report's DataMember and the field bindings, or the labels stay

@@ -20,7 +20,9 @@ Public Class GKBilansUspjehaReport
             WebservisCloudGK.Close()
 
         Catch ex As Exception
+            WebservisCloudGK.Abort()
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         ' The report's DataMember and all field bindings use this table name.
