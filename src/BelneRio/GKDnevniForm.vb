@@ -70,12 +70,13 @@ Partial Public Class GKDnevniForm
 
         If myGKM_ID <> 0 Then
             SetHourGlass(True)
-            Dim myDoc As New DocManUploadTempForm
+            Using myDoc As New DocManUploadTempForm
             myDoc.NoviOpis = myOpis
             myDoc.Vrsta = 1
             myDoc.DocID = myGKM_ID
             myDoc.SetDocCallback = New SetPartnerDelegat(AddressOf UploadIztempCallback)
             myDoc.ShowDialog()
+            End Using
 
 
         End If
