@@ -207,7 +207,11 @@ Public Class GKElektroKUFKIF
             Me.Text = myTitle
             Exit Sub
         Finally
-            ws.Close()
+            If ws.State = CommunicationState.Faulted Then
+                ws.Abort()
+            Else
+                ws.Close()
+            End If
         End Try
 
         ' Only the first table is used. It is copied so the DataSet can be disposed.
@@ -595,6 +599,10 @@ Public Class GKElektroKUFKIF
         Next
 
 
+        ' The print marks these rows itself; the export file does not show them, so they are listed here.
+        If pCentrala <> "" AndAlso Not isPrint Then
+            WarningMessage(pCentrala)
+        End If
         Me.Text = "Prateci..."
         ' The totals row starts with "3". KUF has 9 amounts and KIF has 11, followed by r, the
         ' count of item rows written, including the "A" rows.
@@ -868,7 +876,7 @@ Public Class GKElektroKUFKIF
     Private Function EKK_MMAX(Ulaz As String, Duzina As Integer) As String
         EKK_MMAX = NullToPrazno(Ulaz).Trim
         If EKK_MMAX.Length > Duzina Then
-            EKK_MMAX = EKK_MMAX.Substring(0, Duzina - 1)
+            EKK_MMAX = EKK_MMAX.Substring(0, Duzina)
         End If
     End Function
 
