@@ -65,9 +65,11 @@ Partial Public Class GKGodisnjiObrasciForm
                     Exit Sub
                 End If
             Catch exWebException As Net.WebException
+                Req.Abort()
                 GlobalServiceMessage("GKGodisnjiObrasciForm-btnDownload_Click", exWebException.ToString)
                 Exit Sub
             Catch ex As Exception
+                Req.Abort()
                 WarningMessage(Greska & " " & ex.ToString)
                 Exit Sub
             End Try
@@ -245,6 +247,7 @@ Partial Public Class GKGodisnjiObrasciForm
             Me.Text = "Pripremam...Obrazac 1..."
 
             IzvjestajBD1 = New BudzetObrazac1Report("1", CDate(dePeriodOd.EditValue), CDate(dePeriodDo.EditValue))
+            IzvjestajBD1.CreateDocument()
             Prvi = True
         End If
         If budzet_Obrazac2.Checked Then
