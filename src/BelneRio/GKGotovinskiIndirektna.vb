@@ -26,6 +26,7 @@ Public Class GKGotovinskiIndirektna
                 Exit Sub
             End If
         Catch ex As Exception
+            cloud.Abort()
             lblPeriod.Text = prErrorText & vbNewLine & ex.ToString
             Exit Sub
         End Try
