@@ -69,8 +69,7 @@ Public Class GKGotovinskiIndirektna
     Private Sub fldTEK_BeforePrint(sender As Object, e As PrintEventArgs) Handles fldTEK.BeforePrint
         Try
             ' Text already holds the n0-formatted amount and is parsed back here. If a conversion
-            ' throws, the shared Catch skips the rest of this handler, including PRE and the bold
-            ' styling.
+            ' throws, the Catch skips the remaining number formatting for that row.
             If fldTEK.Text = 0 Then
                 fldTEK.Text = " - "
             ElseIf CDec(fldTEK.Text) < 0 Then
@@ -83,7 +82,9 @@ Public Class GKGotovinskiIndirektna
             ElseIf CDec(fldPRE.Text) < 0 Then
                 fldPRE.Text = "(" & FormatNumber(-CDec(fldPRE.Text), 0) & ")"
             End If
-
+        Catch
+        End Try
+        Try
             ' BOLDE prints white, so it stays invisible and only marks rows that print bold.
             If fldBOLDE.Text = "1" Then
                 fldPozicija.Font = New Font("Tahoma", 8.25, FontStyle.Bold Or FontStyle.Regular, GraphicsUnit.Point, CType(238, Byte))

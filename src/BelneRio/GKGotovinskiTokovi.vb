@@ -24,6 +24,7 @@ Public Class GKGotovinskiTokovi
                 Exit Sub
             End If
         Catch ex As Exception
+            svc.Abort()
             lblPeriod.Text = strwhere + vbNewLine + ex.ToString
             Exit Sub
         End Try
@@ -72,7 +73,7 @@ Public Class GKGotovinskiTokovi
     Private Sub fldTEK_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles fldTEK.BeforePrint
         Try
             ' This one handler also formats fldPRE and sets the row fonts. If either text will not
-            ' convert to a number, the empty Catch skips every later step for that row.
+            ' convert to a number, the empty Catch skips the remaining number formatting for that row.
             If fldTEK.Text = 0 Then
                 fldTEK.Text = " - "
             ElseIf CDec(fldTEK.Text) < 0 Then
@@ -87,6 +88,9 @@ Public Class GKGotovinskiTokovi
                 fldPRE.Text = "(" + FormatNumber(-CDec(fldPRE.Text), 0) + ")"
             End If
 
+        Catch ex As Exception
+        End Try
+        Try
             ' The same label controls are reused for every row. Without the Else branch, bold from
             ' a total row would carry into the rows after it.
             If fldBOLDE.Text = "1" Then
