@@ -49,6 +49,7 @@ Partial Public Class GKKUFKIFForm
                     Exit Sub
                 End If
             Catch err As Exception
+                CloudGKClient.Abort()
                 GlobalServiceMessage(Me.GetType.Name + "-" + System.Reflection.MethodBase.GetCurrentMethod.Name, err.ToString)
                 Exit Sub
             End Try
@@ -199,7 +200,8 @@ Partial Public Class GKKUFKIFForm
 
         ' Rows.Find searches the cached partner table by its primary key, using the row's partner
         ' code.
-        _partnerEmail = NullToPrazno(classPartneri.cachePartneri.Rows.Find(GView.GetFocusedRowCellValue(colP_SIFRA)).Item("P_EMAIL"))
+        Dim partnerRow As DataRow = classPartneri.cachePartneri.Rows.Find(GView.GetFocusedRowCellValue(colP_SIFRA))
+        _partnerEmail = If(partnerRow Is Nothing, "", NullToPrazno(partnerRow.Item("P_EMAIL")))
         _DDC = NullToPrazno(GView.GetFocusedRowCellValue(colGKM_DDC))
         ' A missing attachment is checked before the partner's address, so it is the first warning
         ' shown.
@@ -209,7 +211,7 @@ Partial Public Class GKKUFKIFForm
         End If
         ' The attachment name is the document number with spaces turned into underscores, plus the
         ' extension of the stored file. For example, "UF 12" with "a.pdf" gives "UF_12.pdf".
-        _DocName = GView.GetFocusedRowCellValue(colDOK).ToString.Replace(" ", "_") & _DDC.Substring(_DDC.LastIndexOf("."))
+        _DocName = GView.GetFocusedRowCellValue(colDOK).ToString.Replace(" ", "_") & If(_DDC.LastIndexOf(".") >= 0, _DDC.Substring(_DDC.LastIndexOf(".")), "")
         _KufKif = NullToPrazno(GView.GetFocusedRowCellValue(colRBR))
         _Partner = NullToPrazno(GView.GetFocusedRowCellValue(colPARTNER))
 
@@ -229,13 +231,14 @@ Partial Public Class GKKUFKIFForm
         If GView.FocusedRowHandle = Int32.MinValue Or GView.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle Then Exit Sub
         ' Unlike cm_email, an empty partner address is not rejected here. It is passed to the
         ' dialog as it is.
-        _partnerEmail = NullToPrazno(classPartneri.cachePartneri.Rows.Find(GView.GetFocusedRowCellValue(colP_SIFRA)).Item("P_EMAIL"))
+        Dim partnerRow As DataRow = classPartneri.cachePartneri.Rows.Find(GView.GetFocusedRowCellValue(colP_SIFRA))
+        _partnerEmail = If(partnerRow Is Nothing, "", NullToPrazno(partnerRow.Item("P_EMAIL")))
         _DDC = NullToPrazno(GView.GetFocusedRowCellValue(colGKM_DDC))
         If _DDC = "" Then
             WarningMessage(LR(2980, -1))
             Exit Sub
         End If
-        _DocName = GView.GetFocusedRowCellValue(colDOK).ToString.Replace(" ", "_") & _DDC.Substring(_DDC.LastIndexOf("."))
+        _DocName = GView.GetFocusedRowCellValue(colDOK).ToString.Replace(" ", "_") & If(_DDC.LastIndexOf(".") >= 0, _DDC.Substring(_DDC.LastIndexOf(".")), "")
         _KufKif = NullToPrazno(GView.GetFocusedRowCellValue(colRBR))
         _Partner = NullToPrazno(GView.GetFocusedRowCellValue(colPARTNER))
 
