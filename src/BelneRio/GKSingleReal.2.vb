@@ -173,14 +173,22 @@ Partial Public Class GKSingleReal
         End If
 
         If cboUsluga.EditValue Is Nothing Then
-            PorukaPovratak = LR(176) + vbNewLine
+            If PorukaPovratak = "" Then
+                PorukaPovratak = LR(176) + vbNewLine
+            End If
             PorukaPovratak = PorukaPovratak + " - " + lblUsluga.Text + vbNewLine
-            KontrolaFokusa = cboUsluga
+            If KontrolaFokusa Is Nothing Then
+                KontrolaFokusa = cboUsluga
+            End If
         End If
         If cboObjekat.EditValue Is Nothing Then
-            PorukaPovratak = LR(176) + vbNewLine
+            If PorukaPovratak = "" Then
+                PorukaPovratak = LR(176) + vbNewLine
+            End If
             PorukaPovratak = PorukaPovratak + " - " + lblObjekat.Text + vbNewLine
-            KontrolaFokusa = cboObjekat
+            If KontrolaFokusa Is Nothing Then
+                KontrolaFokusa = cboObjekat
+            End If
         End If
         If PorukaPovratak <> "" Then
             ' A new entry that fails validation with _BrojStavki at 0 leaves it at -1.
