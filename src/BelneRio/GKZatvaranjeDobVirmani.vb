@@ -123,7 +123,9 @@ Public Class GKZatvaranjeDobVirmani
                     ' for 30.00.
                     If myPartnerLast <> "" Then
                         If myPartnerLast <> myRow("PARTNER") Then
-                            Virman(myPartnerLast, myStavkeLast, myIznosLast)
+                            If myIznosLast <> 0 Then
+                                Virman(myPartnerLast, myStavkeLast, myIznosLast)
+                            End If
                             myPartnerLast = myRow("PARTNER")
                             myStavkeLast = ""
                             myIznosLast = 0
