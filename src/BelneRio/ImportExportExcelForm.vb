@@ -17,10 +17,10 @@ Public Class ImportExportExcelForm
     Friend myFormat As String = "xlsx"
     Friend myFormatCSVDelimiter As String = ";"
     ''' <summary>
-    ''' ASCII cannot hold letters such as Š or Č, which appear in the texts this form writes. The
-    ''' .NET ASCII encoder writes ? for them in CSV output unless the caller sets another encoding.
+    ''' UTF-8 holds letters such as Š or Č, which appear in the texts this form writes, so CSV
+    ''' output keeps them unless the caller sets another encoding.
     ''' </summary>
-    Friend myFormatCSVEncoding As System.Text.Encoding = System.Text.Encoding.ASCII
+    Friend myFormatCSVEncoding As System.Text.Encoding = System.Text.Encoding.UTF8
 
 
     Private Sub ImportExportExcelForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -98,10 +98,12 @@ Public Class ImportExportExcelForm
             End If
         Catch w As System.Net.WebException
 
+            cp.Abort()
             GlobalWebServiceMessage()
             Exit Sub
 
         Catch ex As Exception
+            cp.Abort()
             GlobalServiceMessage("RAD1GExcel", ex.ToString)
             Exit Sub
 
@@ -448,10 +450,12 @@ Public Class ImportExportExcelForm
             End If
         Catch w As System.Net.WebException
 
+            cp.Abort()
             GlobalWebServiceMessage()
             Exit Sub
 
         Catch ex As Exception
+            cp.Abort()
             GlobalServiceMessage("ImportExportExcelForm", ex.ToString)
             Exit Sub
 
@@ -495,13 +499,13 @@ Public Class ImportExportExcelForm
             tek.Cells("C20").Value = GetFirma.Adresa    'Adresa
             tek.Cells("G20").Value = GetFirma.Tel    'Telefon
 
-            ' Characters 0 to 3 of Statistika go here, one per cell. If the value is short, the
+            ' Characters 0, 1, 3 and 4 of Statistika go here, one per cell. If the value is short, the
             ' Catch keeps whatever was written before the first missing index.
             Try
                 tek.Cells("S22").Value = GetFirma.Statistika.Substring(0, 1)
                 tek.Cells("T22").Value = GetFirma.Statistika.Substring(1, 1)
-                tek.Cells("U22").Value = GetFirma.Statistika.Substring(2, 1)
-                tek.Cells("V22").Value = GetFirma.Statistika.Substring(3, 1)
+                tek.Cells("U22").Value = GetFirma.Statistika.Substring(3, 1)
+                tek.Cells("V22").Value = GetFirma.Statistika.Substring(4, 1)
             Catch
 
             End Try
@@ -609,10 +613,12 @@ Public Class ImportExportExcelForm
             End If
         Catch w As System.Net.WebException
 
+            cp.Abort()
             GlobalWebServiceMessage()
             Exit Sub
 
         Catch ex As Exception
+            cp.Abort()
             GlobalServiceMessage("ImportExportExcelForm", ex.ToString)
             Exit Sub
 
@@ -710,10 +716,12 @@ Public Class ImportExportExcelForm
             End If
         Catch w As System.Net.WebException
 
+            cp.Abort()
             GlobalWebServiceMessage()
             Exit Sub
 
         Catch ex As Exception
+            cp.Abort()
             GlobalServiceMessage("ImportExportExcelForm", ex.ToString)
             Exit Sub
 
