@@ -21,7 +21,7 @@ Partial Public Class InventuraForm
             clSta.P36_RMS_POS_DOKTOR = FMDec(txtManjakV.Text, 2)
             clSta.P35_RMS_POS_UDIOZAVODA = FMDec(txtKnjigSaldo.Text, 2)
 
-            clSta.P07_RMS_FC = FMDec(txtKnjigCijena.Text, 2)
+            clSta.P07_RMS_FC = FMDec(txtKnjigCijena.Text, gZ)
             clSta.P10_RMS_MARZA = FMDec(txtMarza.Text, gZ)
             clSta.P11_RMS_VPC = FMDec(txtVPC.Text, gZ)
             clSta.P19_RMS_POREZ = FMDec(txtPorez.Text, gZ)
