@@ -391,7 +391,9 @@ Partial Public Class KalkulacijeForm
 
             ' The indicator cell that has no row is painted normally first, then overlaid with red
             ' at alpha 100 out of 255.
-            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), r)
+            Using b As New SolidBrush(Color.FromArgb(100, 255, 0, 0))
+                e.Cache.FillRectangle(b, r)
+            End Using
             ' DrawRectangle covers Width+1 by Height+1 pixels, so both sizes shrink by one to keep
             ' the border inside the cell.
             r.Height = r.Height - 1
@@ -435,7 +437,9 @@ Partial Public Class KalkulacijeForm
             e.Painter.DrawObject(e.Info)
             Dim r As Rectangle = e.Bounds
 
-            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), r)
+            Using b As New SolidBrush(Color.FromArgb(100, 255, 0, 0))
+                e.Cache.FillRectangle(b, r)
+            End Using
             r.Height = r.Height - 1
             r.Width = r.Width - 1
             e.Cache.DrawRectangle(Pens.Red, r)
