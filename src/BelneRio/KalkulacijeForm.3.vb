@@ -65,7 +65,7 @@ Partial Public Class KalkulacijeForm
 
                 Select Case Sort_
                     Case ""
-                        KreirajSort("dbo.tblRMSta.RMS_ID ASC", SortOrderString_)
+                        KreirajSort("dbo.tblRMSta.RMS_ID ASC", Sort_String)
                     Case "RMS_SIFRA"
                         KreirajSort("dbo.tblArtikli.ART_SIFRA " & SortOrderString_, Sort_String)
                     Case "ART_KATBR"
