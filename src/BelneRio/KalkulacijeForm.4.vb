@@ -383,6 +383,7 @@ Partial Public Class KalkulacijeForm
                     e.Cancel = True
                 End If
                 kontoForm.Close()
+                kontoForm.Dispose()
             End If
 
             cKonto.Dispose()
@@ -418,6 +419,7 @@ Partial Public Class KalkulacijeForm
                     e.Cancel = True
                 End If
                 kontoForm.Close()
+                kontoForm.Dispose()
             End If
             cKonto.Dispose()
         End If
@@ -517,6 +519,7 @@ Partial Public Class KalkulacijeForm
                 Me.lbnObrJed.Text = ""
             End If
             newForm.Close()
+            newForm.Dispose()
 
 
         End If
