@@ -521,6 +521,12 @@ Partial Public Class KalkulacijeForm
                             SetHourGlass(False)
                             GlobalServiceMessage("ExcellCallBack_Simple", ex.ToString)
                             Exit Sub
+                        Finally
+                            Try
+                                cRM.Close()
+                            Catch
+                                cRM.Abort()
+                            End Try
                         End Try
 
                         PopulateGridStavke(GVZag.GetFocusedRowCellValue(colRMZ_ID))
