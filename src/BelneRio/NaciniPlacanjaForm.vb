@@ -281,6 +281,7 @@ Public Class NaciniPlacanjaForm
                 ceNP_PROVIZIJA.EditValue = FMDec(GView.GetRowCellValue(GView.FocusedRowHandle, colNP_PROVIZIJA), 2)
                 cboNP_TIP.EditValue = CShort(GView.GetRowCellValue(GView.FocusedRowHandle, colNP_TIP))
                 txtNP_PROVIZIJAKONTO.Text = NullToPrazno(GView.GetRowCellValue(GView.FocusedRowHandle, colNP_PROVIZIJAKONTO))
+                Call txtNP_PROVIZIJAKONTO_LostFocus(txtNP_PROVIZIJAKONTO, EventArgs.Empty)
                 ceNP_Aktivno.Checked = GView.GetRowCellValue(GView.FocusedRowHandle, colNP_Aktivno)
                 ceNP_POPUSTPOS.EditValue = FMDec(GView.GetRowCellValue(GView.FocusedRowHandle, colNP_POPUSTPOS), 2)
                 ceNP_MINIZNOS.EditValue = FMDec(GView.GetRowCellValue(GView.FocusedRowHandle, colNP_MINIZNOS), 2)
@@ -306,9 +307,9 @@ Public Class NaciniPlacanjaForm
         If (btnBrisi.Enabled = True) Then
 
 
-            ' Stops on the two special handles tested here. Every other handle is treated as a
-            ' data row.
-            If ((GView.FocusedRowHandle = Int32.MinValue) Or (GView.FocusedRowHandle = -2147483646)) Then : Exit Sub : End If
+            ' Stops on any negative handle, such as group rows and the auto-filter row. Every other
+            ' handle is treated as a data row.
+            If (GView.FocusedRowHandle < 0) Then : Exit Sub : End If
             If (CInt(GView.GetRowCellDisplayText(GView.FocusedRowHandle, colNP_ID)) < 0) And (gOnlineOffLine = 1) Then Exit Sub
             Dim myMessage As String = ""
             myRowIndex = 0
@@ -438,8 +439,11 @@ Public Class NaciniPlacanjaForm
             If (isNew = True) Then myRowIndex = GView.LocateByValue(0, colNP_ID, myID)
             GView.SelectRow(myRowIndex)
             GView.FocusedRowHandle = myRowIndex
+        Else
+            ' classNaciniPlacanja.Snimi has already restored an edited cached row.
+            Exit Sub
         End If
-        ' The sound, the unlock and the button refresh run whether or not the save succeeded.
+        ' The sound, the unlock and the button refresh run only after the save succeeded.
         Call Sviraj("STAVKA")
         Call LockBasicWindow(False)
         Call ButtonsEnabled()
@@ -539,6 +543,7 @@ Public Class NaciniPlacanjaForm
                     lbnNP_KONTO.Text = ""
                 End If
                 myTrans.Close()
+                myTrans.Dispose()
             End If
         Else
             lbnNP_KONTO.Text = ""
@@ -561,6 +566,7 @@ Public Class NaciniPlacanjaForm
                     lbnNP_PROVIZIJAKONTO.Text = String.Empty
                 End If
                 myTrans.Close()
+                myTrans.Dispose()
             End If
         Else
             lbnNP_PROVIZIJAKONTO.Text = String.Empty
