@@ -121,6 +121,7 @@ Partial Public Class NarudzbeDobavForm
                     ' every catalog number resolves.
                     If mPoruka <> "" Then
                         MyNotePad("Ne postoje šifre u Cijenama za ovo skladište za kataloške:" & vbNewLine & mPoruka)
+                        SetHourGlass(False)
                         Return
                     End If
 
@@ -154,6 +155,7 @@ Partial Public Class NarudzbeDobavForm
                     ' numbers.
                     If mPoruka <> "" Then
                         MyNotePad("Ne postoje šifre u Cijenama za ovo skladište za bar kodove:" & vbNewLine & mPoruka)
+                        SetHourGlass(False)
                         Return
                     End If
 
@@ -216,6 +218,7 @@ Partial Public Class NarudzbeDobavForm
                 ' Any item code without a price for this warehouse blocks the send.
                 If mPoruka <> "" Then
                     MyNotePad("Ne postoje šifre u Cijenama za ovo skladište:" & vbNewLine & mPoruka)
+                    SetHourGlass(False)
                     Return
                 End If
 
@@ -256,6 +259,12 @@ Partial Public Class NarudzbeDobavForm
                     SetHourGlass(False)
                     GlobalServiceMessage("ExcellCallBack_Simple", ex.ToString)
                     Return
+                Finally
+                    Try
+                        wbsResult.Close()
+                    Catch
+                        wbsResult.Abort()
+                    End Try
                 End Try
 
                 PopulateGridStavke(GVZag.GetFocusedRowCellValue(colRMZ_ID))
@@ -313,7 +322,8 @@ Partial Public Class NarudzbeDobavForm
 
             ' Without a partner e-mail address, a warning names the partner and no mail is
             ' prepared.
-            mPartnerMail = NullToPrazno(cachePartneri.Rows.Find(GVZag.GetFocusedRowCellValue(colRMZ_PARTNER)).Item("P_EMAIL"))
+            Dim partnerRow As DataRow = cachePartneri.Rows.Find(GVZag.GetFocusedRowCellValue(colRMZ_PARTNER))
+            If partnerRow IsNot Nothing Then mPartnerMail = NullToPrazno(partnerRow.Item("P_EMAIL"))
 
             ' Otvaranje email-a samo ako postoji email Adresa kod Partnera
             If String.IsNullOrEmpty(mPartnerMail) Then
@@ -334,7 +344,8 @@ Partial Public Class NarudzbeDobavForm
 
             ' Unlike the plain e-mail, an empty partner address is passed on to the copy form
             ' here.
-            mPartnerMail = NullToPrazno(cachePartneri.Rows.Find(GVZag.GetFocusedRowCellValue(colRMZ_PARTNER)).Item("P_EMAIL"))
+            Dim partnerRow As DataRow = cachePartneri.Rows.Find(GVZag.GetFocusedRowCellValue(colRMZ_PARTNER))
+            If partnerRow IsNot Nothing Then mPartnerMail = NullToPrazno(partnerRow.Item("P_EMAIL"))
 
             ' Poziv forme
             Using f1 As New SlanjeEmailaCCForm
