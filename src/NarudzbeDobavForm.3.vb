@@ -483,7 +483,9 @@ Partial Public Class NarudzbeDobavForm
             e.Handled = True
             e.Painter.DrawObject(e.Info)
             Dim rect As System.Drawing.Rectangle = e.Bounds
-            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), rect)
+            Using brush As New SolidBrush(Color.FromArgb(100, 255, 0, 0))
+                e.Cache.FillRectangle(brush, rect)
+            End Using
             ' The rectangle is shrunk by one pixel so the outline's right and bottom edges stay
             ' inside the cell bounds.
             rect.Height -= 1 : rect.Width -= 1

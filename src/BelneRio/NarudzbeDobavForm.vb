@@ -26,7 +26,9 @@ Partial Public Class NarudzbeDobavForm
             e.Handled = True
             e.Painter.DrawObject(e.Info)
             Dim r As Rectangle = e.Bounds
-            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), r)
+            Using brush As New SolidBrush(Color.FromArgb(100, 255, 0, 0))
+                e.Cache.FillRectangle(brush, r)
+            End Using
             ' The frame is shrunk by one pixel so its right and bottom edges stay inside the
             ' indicator bounds.
             r.Height = r.Height - 1
@@ -430,6 +432,7 @@ Partial Public Class NarudzbeDobavForm
                 PopulateGridStavke(GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colRMZ_ID))
             End If
         Catch ex As Exception
+            xClient.Abort()
             ' The method name is added to the log key so the failing handler can be identified,
             ' e.g. "NarudzbeDobavForm_btnPotvrdaKolicina_ItemClick".
             GlobalServiceMessage("NarudzbeDobavForm_" + System.Reflection.MethodBase.GetCurrentMethod().Name, ex.ToString)
@@ -455,6 +458,7 @@ Partial Public Class NarudzbeDobavForm
                 PopulateGridStavke(GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colRMZ_ID))
             End If
         Catch ex As Exception
+            xClient.Abort()
             GlobalServiceMessage("NarudzbeDobavForm_" + System.Reflection.MethodBase.GetCurrentMethod().Name, ex.ToString)
         End Try
         SetHourGlass(False)
@@ -477,6 +481,7 @@ Partial Public Class NarudzbeDobavForm
                 PopulateGridStavke(GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colRMZ_ID))
             End If
         Catch ex As Exception
+            xClient.Abort()
             GlobalServiceMessage("NarudzbeDobavForm_" + System.Reflection.MethodBase.GetCurrentMethod().Name, ex.ToString)
         End Try
         SetHourGlass(False)
@@ -526,6 +531,7 @@ Partial Public Class NarudzbeDobavForm
                     Exit Sub
                 End If
             Catch ex As Exception
+                xClient.Abort()
                 GlobalServiceMessage("NarudzbeDobavForm_" + System.Reflection.MethodBase.GetCurrentMethod().Name, ex.ToString)
                 Exit Sub
             End Try
@@ -555,6 +561,7 @@ Partial Public Class NarudzbeDobavForm
                 ' on error.
                 If greska <> "" Then WarningMessage(greska) : Exit Sub
             Catch ex As Exception
+                xClient.Abort()
                 GlobalServiceMessage("NarudzbeDobavForm_" + System.Reflection.MethodBase.GetCurrentMethod().Name, ex.ToString)
                 Exit Sub
             End Try
