@@ -263,7 +263,9 @@ Partial Public Class NivelacijaForm
             e.Handled = True
             e.Painter.DrawObject(e.Info)
             Dim r As Rectangle = e.Bounds
-            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), r)
+            Using b As New SolidBrush(Color.FromArgb(100, 255, 0, 0))
+                e.Cache.FillRectangle(b, r)
+            End Using
             ' The rectangle is shrunk by one pixel so the red border is drawn inside the cell
             ' bounds.
             r.Height = r.Height - 1
@@ -297,7 +299,9 @@ Partial Public Class NivelacijaForm
             e.Handled = True
             e.Painter.DrawObject(e.Info)
             Dim r As Rectangle = e.Bounds
-            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), r)
+            Using b As New SolidBrush(Color.FromArgb(100, 255, 0, 0))
+                e.Cache.FillRectangle(b, r)
+            End Using
             r.Height = r.Height - 1
             r.Width = r.Width - 1
             e.Cache.DrawRectangle(Pens.Red, r)
@@ -454,6 +458,7 @@ Partial Public Class NivelacijaForm
                 .SetDocCallback = AddressOf UploadIztempCallback
             }
             dokTemp.ShowDialog()
+            dokTemp.Dispose()
         End If
 
     End Sub
