@@ -434,8 +434,9 @@ Public Class ObrJedForm
 
         br.Font = New Font("Tahoma", 14, FontStyle.Bold)
         br.StringFormat = New DevExpress.XtraPrinting.BrickStringFormat(StringAlignment.Center)
-        e.Graph.DrawString(GetFirma.FirmaIme, Color.Black, New RectangleF(0, 0, 150, 25), DevExpress.XtraPrinting.BorderSide.None).Font = New Font("Tahoma", 8.25, FontStyle.Regular)
-        br.StringFormat = New DevExpress.XtraPrinting.BrickStringFormat(StringAlignment.Near)
+        Dim brFirma As DevExpress.XtraPrinting.TextBrick = e.Graph.DrawString(GetFirma.FirmaIme, Color.Black, New RectangleF(0, 0, 150, 25), DevExpress.XtraPrinting.BorderSide.None)
+        brFirma.Font = New Font("Tahoma", 8.25, FontStyle.Regular)
+        brFirma.StringFormat = New DevExpress.XtraPrinting.BrickStringFormat(StringAlignment.Near)
     End Sub
 
     Private Sub Snimi()
@@ -518,9 +519,12 @@ Public Class ObrJedForm
         'InsertUpdate u remote DB u posebnom threadu
         dlk = New classObrJed(Me)
         ' The save to the remote database runs on its own background thread so the form does not
-        ' wait for it. The lambda reads isNew and dll when the thread runs, and the cache is
-        ' updated below without waiting for the save to finish.
-        snimiThread = New Thread(New ThreadStart(Sub() dlk.SnimiAsync(isNew, dll)))
+        ' wait for it. The lambda gets copies of isNew and dll taken before the thread starts,
+        ' and the cache is updated below without waiting for the save to finish.
+        Dim snimiNovi As Boolean = isNew
+        Dim dllKopija As DataRow = classObrJed.cacheObrJed.Clone().NewRow()
+        dllKopija.ItemArray = dll.ItemArray
+        snimiThread = New Thread(New ThreadStart(Sub() dlk.SnimiAsync(snimiNovi, dllKopija)))
         snimiThread.Name = "SnimiObrJed"
         snimiThread.IsBackground = True
         snimiThread.Start()
@@ -750,6 +754,16 @@ Public Class ObrJedForm
                         SetHourGlass(False)
                         GlobalServiceMessage("ExcellCallBack_ObrJed_ImportExcel_Novi", ex.ToString)
                         Exit Sub
+                    Finally
+                        Try
+                            If BS_ImportClient.State = CommunicationState.Faulted Then
+                                BS_ImportClient.Abort()
+                            Else
+                                BS_ImportClient.Close()
+                            End If
+                        Catch
+                            BS_ImportClient.Abort()
+                        End Try
                     End Try
 
                     ' The cache is refreshed on this thread before PopulateGrid builds a new view
