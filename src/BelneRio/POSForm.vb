@@ -80,7 +80,7 @@ Partial Public Class POSForm
         sFiskalniString.AppendLine(drProdavnica.Item("SKL_NAZIV"))
 
         sFiskalniString.Append("JIB: " & drProdavnica.Item("SKH_JIB"))
-        If Not String.IsNullOrWhiteSpace(drProdavnica.Item("SKH_PDV")) Then
+        If Not String.IsNullOrWhiteSpace(modPomocneFunkcije.NullToPrazno(drProdavnica.Item("SKH_PDV"))) Then
             sFiskalniString.Append("  PDV:" & drProdavnica.Item("SKH_PDV"))
         End If
         sFiskalniString.Append(Environment.NewLine)
@@ -245,10 +245,15 @@ Partial Public Class POSForm
         End Try
 
         arrKom = Split(Sekvenca, ";")
-        For Each komanda In arrKom
-            poruka = poruka & Chr(komanda)
-        Next
-        PrintLine(nFile, poruka)
+        Try
+            For Each komanda In arrKom
+                poruka = poruka & Chr(komanda)
+            Next
+            PrintLine(nFile, poruka)
+        Catch ex As Exception
+            FileClose(nFile)
+            Throw
+        End Try
 
         Try
             ' The file is closed before the copy so all written text is on disk when it is copied.
@@ -317,6 +322,7 @@ Partial Public Class POSForm
             Thread.Sleep(100)
             File.Delete(fName)
         Catch ex As Exception
+            MsgBox(ex.ToString)
         End Try
 
     End Sub
