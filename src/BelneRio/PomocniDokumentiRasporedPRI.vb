@@ -303,8 +303,8 @@ Public Class PomocniDokumentiRasporedPRI
 
                 Dim VrijednostNakonVracanja As Decimal = CDec(colPRENOS.SummaryItem.SummaryValue.ToString)
                 lbnPreostalo.Text = FormatNumber((CDec(GVSta.GetFocusedRowCellValue(colRMS_ULAZ)) - VrijednostNakonVracanja), gK)
-                lbnPreostalo.ForeColor = Color.Red
                 lbnPreostalo.ForeColor = SystemColors.WindowText
+                lbnPreostalo.ForeColor = Color.Red
             Else
                 lbnPreostalo.ForeColor = SystemColors.WindowText
             End If
@@ -363,6 +363,13 @@ Public Class PomocniDokumentiRasporedPRI
                 MyNotePad(ErrorMsg)
             Else
                 MsgBox("GOTOVO!")
+                For Each dRowS As DataRow In dtStanja.Rows
+                    dRowS("PRENOS") = FMDec(0, gK)
+                Next
+                dtStanja.AcceptChanges()
+                If GVSta.FocusedRowHandle >= 0 Then
+                    PoredjenjeGridKolicina()
+                End If
             End If
             If ds IsNot Nothing Then
                 ds.Dispose()
