@@ -38,6 +38,8 @@ Partial Public Class PosjeteSingleWin
         Catch ex As Exception
             WarningMessage(ex.ToString)
             Exit Sub
+        Finally
+            If wb.State <> System.ServiceModel.CommunicationState.Closed Then wb.Abort()
         End Try
 
         For i = 0 To ds.Tables(0).Rows.Count - 1
@@ -46,9 +48,6 @@ Partial Public Class PosjeteSingleWin
             Try
 
                 txtExtraUsluge.Text = RefreshExtra(MyID)
-                ' This runs before gboFirma and gboGost are set from the row below. The balance
-                ' therefore uses whatever those editors held before this row.
-                txtInfo.Text = FormatNumber(GetSaldo(), 2)
 
                 seBroj.EditValue = ds.Tables(0).Rows(i).Item("POSS_ID")
                 ' One timestamp feeds two editors, the date part and the time part.
@@ -103,6 +102,9 @@ Partial Public Class PosjeteSingleWin
 
                 gboDogadjaj.EditValue = ds.Tables(0).Rows(i).Item("POSS_GRUPAID")
                 gboFirma.EditValue = ds.Tables(0).Rows(i).Item("POSS_FIRMAID")
+                ' This runs after gboFirma and gboGost are set from this row, so the balance
+                ' belongs to the loaded stay.
+                txtInfo.Text = FormatNumber(GetSaldo(), 2)
                 gboAgencija.EditValue = ds.Tables(0).Rows(i).Item("POSS_AGENCIJAID")
                 txtRefNo.Text = NullToPrazno(ds.Tables(0).Rows(i).Item("POSS_REFNO"))
                 cboDugujePotrazuje.EditValue = CInt(ds.Tables(0).Rows(i).Item("POSS_AGENCIJADUGPOT"))
@@ -196,6 +198,8 @@ Partial Public Class PosjeteSingleWin
         Catch ex As Exception
             WarningMessage(ex.ToString)
             Return ""
+        Finally
+            If wb.State <> System.ServiceModel.CommunicationState.Closed Then wb.Abort()
         End Try
 
         If DrURef = "" Then
@@ -240,6 +244,8 @@ Partial Public Class PosjeteSingleWin
         Catch ex As Exception
             WarningMessage(ex.ToString)
             Return ""
+        Finally
+            If wb.State <> System.ServiceModel.CommunicationState.Closed Then wb.Abort()
         End Try
 
         Return p1
@@ -289,6 +295,8 @@ Partial Public Class PosjeteSingleWin
         Catch ex As Exception
             WarningMessage(ex.ToString)
             Return 0
+        Finally
+            If wb.State <> System.ServiceModel.CommunicationState.Closed Then wb.Abort()
         End Try
 
         Return p2
