@@ -244,7 +244,7 @@ Partial Public Class PrijenosniceForm
         If GVZag.FocusedRowHandle >= 0 Then
             ' When colX is non-zero, rights are taken from RMZ_SKLADISTE2 instead of
             ' RMZ_SKLADISTE. The same flag gives those rows their gradient in GVZag_RowStyle.
-            If GVZag.GetFocusedRowCellValue(colX) <> 0 Then
+            If NullToInt32(GVZag.GetFocusedRowCellValue(colX)) <> 0 Then
                 PostaviPravo(GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colRMZ_SKLADISTE2)) 'POSTAVIse PRAVa za preuzimanje
             Else
                 PostaviPravo(GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colRMZ_SKLADISTE)) 'POSTAVIse PRAVa za preuzimanje
@@ -349,7 +349,9 @@ Partial Public Class PrijenosniceForm
             e.Handled = True
             e.Painter.DrawObject(e.Info)
             Dim rect As Rectangle = e.Bounds
-            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), rect)
+            Using brush As New SolidBrush(Color.FromArgb(100, 255, 0, 0))
+                e.Cache.FillRectangle(brush, rect)
+            End Using
 
             ' Width and height are reduced by 1 because the outline is drawn one pixel past its
             ' size. For a 20x18 cell, a 19x17 rectangle keeps the border inside the bounds.
@@ -390,7 +392,9 @@ Partial Public Class PrijenosniceForm
             e.Handled = True
             e.Painter.DrawObject(e.Info)
             Dim rect As Rectangle = e.Bounds
-            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), rect)
+            Using brush As New SolidBrush(Color.FromArgb(100, 255, 0, 0))
+                e.Cache.FillRectangle(brush, rect)
+            End Using
 
             rect.Height = rect.Height - 1
             rect.Width = rect.Width - 1
