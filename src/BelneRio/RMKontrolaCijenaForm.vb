@@ -89,8 +89,8 @@ Public Class RMKontrolaCijenaForm
         ' Values outside 0..8 fall back to ±0.01.
         Select Case gNC
             Case 0
-                pozNC = 0
-                negNC = 0
+                pozNC = +1
+                negNC = -1
             Case 1
                 pozNC = +0.1
                 negNC = -0.1
@@ -122,8 +122,8 @@ Public Class RMKontrolaCijenaForm
         ' Same rule for VPC, but it only covers 0..6 places. Anything above falls back to ±0.01.
         Select Case gZ
             Case 0
-                pozVPC = 0
-                negVPC = 0
+                pozVPC = +1
+                negVPC = -1
             Case 1
                 pozVPC = +0.1
                 negVPC = -0.1
@@ -301,7 +301,7 @@ Public Class RMKontrolaCijenaForm
         End If
     End Sub
     Private Sub gView_RowCellStyle(ByVal sender As Object, ByVal e As RowCellStyleEventArgs) Handles gView.RowCellStyle
-        If e.Column.FieldName = "RazlikaNC" OrElse e.Column.FieldName = "RazlikaVPC" OrElse e.Column.FieldName = "RazlikaMPC" OrElse e.Column.FieldName = "RMS_POPUSTPOS" OrElse e.Column.FieldName = "RMS_VPC" Then
+        If e.Column.FieldName = "RazlikaNC" OrElse e.Column.FieldName = "RazlikaVPC" OrElse e.Column.FieldName = "RazlikaMPC" OrElse e.Column.FieldName = "RMS_POPUSTPOS" OrElse e.Column.FieldName = "RMS_VPC" OrElse e.Column.FieldName = "SKC_CIJENABEZ" Then
             ' Negative handles are group or special rows, which have no data cell to test.
             If e.RowHandle >= 0 Then
                 If isFakture = True Then
@@ -313,7 +313,7 @@ Public Class RMKontrolaCijenaForm
 
                     ElseIf e.Column.FieldName = "SKC_CIJENABEZ" Then
 
-                        If FMDec((CType(gView.GetRowCellValue(e.RowHandle, colSKC_CIJENABEZ), Decimal)), 2) <> FMDec((CType(gView.GetRowCellValue(e.RowHandle, colVPCNETOZadnja), Decimal)), 2) Then
+                        If FMDec(gView.GetRowCellValue(e.RowHandle, colSKC_CIJENABEZ), 2) <> FMDec(gView.GetRowCellValue(e.RowHandle, colVPCNETOZadnja), 2) Then
                             e.Appearance.BackColor = System.Drawing.Color.YellowGreen
                         End If
 
