@@ -41,6 +41,8 @@ Public Class RMLabeleReport12x5A
                 End If
             Catch ex As Exception
                 GlobalServiceMessage("RMLabeleReport12x5", ex.ToString)
+                WS.Abort()
+                Exit Sub
             End Try
         Else
             Try
@@ -60,6 +62,9 @@ Public Class RMLabeleReport12x5A
                 End If
             Catch ex As Exception
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                WS.Abort()
+                If dsParam IsNot Nothing Then dsParam.Dispose()
+                Exit Sub
             End Try
         End If
         If PozivIzPomDok Then
@@ -127,7 +132,7 @@ Public Class RMLabeleReport12x5A
                         NewRow.Item("ART_PAKOVANJE") = 1
                         NewRow.Item("ART_JM") = rr("ART_JM")
                         NewRow.Item("RMS_VPC") = rr("SKC_CIJENABEZ")
-                        NewRow.Item("RMS_MPC") = rr("SKC_CIJENASA")
+                        NewRow.Item("RMS_MPC") = If(VS <> 2 AndAlso Not KaoMPC, rr("SKC_CIJENABEZ"), rr("SKC_CIJENASA"))
                         ds.Tables(0).Rows.Add(NewRow)
                     End If
                 End If
