@@ -43,7 +43,9 @@ Public Class RMLabeleReport12x5DD
                     Return
                 End If
             Catch ex As Exception
+                Proxy.Abort()
                 GlobalServiceMessage("RMLabeleReport12x5", ex.ToString)
+                Return
             End Try
         Else
             Try
@@ -64,7 +66,9 @@ Public Class RMLabeleReport12x5DD
                 End If
 
             Catch ex As Exception
+                Proxy.Abort()
                 GlobalServiceMessage("RMLabeleReport12x5", ex.ToString)
+                Return
             End Try
 
         End If
@@ -87,11 +91,11 @@ Public Class RMLabeleReport12x5DD
                 Try
                     dsSet1.Tables(0).Rows(i)("RMS_UNESENIBARKOD") = pom.DajPrviBarKod_LINQ
                 Catch ex As Exception
-                    ' A failed barcode lookup leaves the constructor here, skipping all remaining
-                    ' steps.
-                    Exit Sub
+                    ' A failed barcode lookup keeps the row's current barcode and goes on with
+                    ' the next row.
+                Finally
+                    pom.Dispose()
                 End Try
-                pom.Dispose()
             Next
         End If
         dsSet1.AcceptChanges()
@@ -136,7 +140,7 @@ Public Class RMLabeleReport12x5DD
                         newRow("ART_PAKOVANJE") = 1
                         newRow("ART_JM") = row("ART_JM")
                         newRow("RMS_VPC") = row("SKC_CIJENABEZ")
-                        newRow("RMS_MPC") = row("SKC_CIJENASA")
+                        newRow("RMS_MPC") = If(VS <> 2 AndAlso Not KaoMPC, row("SKC_CIJENABEZ"), row("SKC_CIJENASA"))
                         dsSet1.Tables(0).Rows.Add(newRow)
                     End If
                 End If
