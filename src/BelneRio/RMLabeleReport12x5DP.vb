@@ -56,7 +56,9 @@ Public Class RMLabeleReport12x5DP
                 End If
 
             Catch ex As Exception
+                artServis.Abort()
                 GlobalServiceMessage("RMLabeleReport12x5", ex.ToString)
+                Exit Sub
             End Try
         Else
             Try
@@ -74,7 +76,9 @@ Public Class RMLabeleReport12x5DP
                     Exit Sub
                 End If
             Catch ex As Exception
+                artServis.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
         End If
         Dim AC As classArtikalBarkodovi = Nothing
@@ -95,10 +99,11 @@ Public Class RMLabeleReport12x5DP
                 Try
                     ds.Tables(0).Rows(j)("RMS_UNESENIBARKOD") = AC.DajPrviBarKod_LINQ
                 Catch ex As Exception
-                    ' Leaving here skips binding, so the report shows no rows.
-                    Exit Sub
+                    ' A failed barcode lookup keeps the row's current barcode and goes on with
+                    ' the next row.
+                Finally
+                    AC.Dispose()
                 End Try
-                AC.Dispose()
             Next
         End If
         ds.AcceptChanges()
@@ -145,7 +150,7 @@ Public Class RMLabeleReport12x5DP
                         dr("ART_PAKOVANJE") = 1
                         dr("ART_JM") = DR_SC("ART_JM")
                         dr("RMS_VPC") = DR_SC("SKC_CIJENABEZ")
-                        dr("RMS_MPC") = DR_SC("SKC_CIJENASA")
+                        dr("RMS_MPC") = If(VS <> 2 AndAlso Not KaoMPC, DR_SC("SKC_CIJENABEZ"), DR_SC("SKC_CIJENASA"))
                         ds.Tables(0).Rows.Add(dr)
                     End If
                 End If
