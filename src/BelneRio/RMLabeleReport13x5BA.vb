@@ -23,11 +23,13 @@ Public Class RMLabeleReport13x5BA
                 ' Leaving here keeps the report on the designer's empty data set.
                 If Not String.IsNullOrEmpty(Greska) Then modPomocneFunkcije.WarningMessage(Greska) : Exit Sub
             Catch ex As Exception
+                proxyRM.Abort()
                 modPomocneFunkcije.GlobalServiceMessage("RMLabeleReport13x5BA", ex.ToString())
+                Exit Sub
             End Try
         Else
+            Dim dsTemp As DataSet = New DataSet("DS")
             Try
-                Dim dsTemp As DataSet = New DataSet("DS")
                 Dim dtTemp As DataTable = New DataTable
                 dtTemp = DT.Copy() : dtTemp.TableName = "DT"
                 dsTemp.Tables.Add(dtTemp)
@@ -35,7 +37,9 @@ Public Class RMLabeleReport13x5BA
                 proxyRM.Close() : dsTemp.Dispose()
                 If Not String.IsNullOrEmpty(Greska) Then modPomocneFunkcije.WarningMessage(Greska) : Exit Sub
             Catch ex As Exception
+                proxyRM.Abort() : dsTemp.Dispose()
                 modPomocneFunkcije.GlobalServiceMessage("RMLabeleReport3x7", ex.ToString())
+                Exit Sub
             End Try
         End If
 
@@ -57,6 +61,7 @@ Public Class RMLabeleReport13x5BA
                     DS.Tables(0).Rows(i)("RMS_UNESENIBARKOD") = cabr.DajPrviBarKod_LINQ()
                 Catch ex As Exception
                     Me.lblDok.Text = ex.Message
+                    cabr.Dispose()
                     ' On failure the error text replaces the document field and the report keeps
                     ' its empty data set.
                     Exit Sub
