@@ -40,7 +40,9 @@ Public Class RMLabeleReport13x5SS
                 End If
 
             Catch ex As Exception
+                proxy.Abort()
                 GlobalServiceMessage("RMLabeleReport12x5", ex.ToString)
+                Exit Sub
             End Try
         Else
 
@@ -62,7 +64,9 @@ Public Class RMLabeleReport13x5SS
                 End If
 
             Catch ex As Exception
+                proxy.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
 
         End If
@@ -89,6 +93,7 @@ Public Class RMLabeleReport13x5SS
                     ' On failure the message is shown in lblKM and the constructor stops before
                     ' any data is bound.
                     lblKM.Text = ex.Message
+                    oRB.Dispose()
                     Exit Sub
                 End Try
 
