@@ -45,8 +45,9 @@ Public Class RMLabeleReport2x2C2
                     Exit Sub
                 End If
             Catch exGlobal As Exception
-
+                service.Abort()
                 GlobalServiceMessage("RMLabeleReport2x1I", exGlobal.ToString)
+                Exit Sub
             End Try
 
         Else
@@ -73,8 +74,9 @@ Public Class RMLabeleReport2x2C2
 
 
             Catch exGlobal As Exception
-
+                service.Abort()
                 GlobalServiceMessage("RMLabeleReport2x1I", exGlobal.ToString)
+                Exit Sub
             End Try
         End If
 
@@ -132,8 +134,8 @@ Public Class RMLabeleReport2x2C2
                         ROW("ART_NAZIV") = oRow("ART_NAZIV")
                         ROW("RMZ_TKM") = " "
                         ROW("ART_JM") = oRow("ART_JM")
-                        ROW("RMS_VPC") = oRow("SKC_CIJENABEZ")
-                        ROW("RMS_MPC") = oRow("SKC_CIJENASA")
+                        ROW("RMS_VPC") = If(VS <> 2 AndAlso Not KaoMPC, oRow("SKC_CIJENASA"), oRow("SKC_CIJENABEZ"))
+                        ROW("RMS_MPC") = If(VS <> 2 AndAlso Not KaoMPC, oRow("SKC_CIJENABEZ"), oRow("SKC_CIJENASA"))
                         ROW("ART_PAKOVANJE") = oArt.Pakovanje
                         ' An empty barcode here lets the loop below fill in the item's first
                         ' barcode.
