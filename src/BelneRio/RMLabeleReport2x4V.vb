@@ -29,7 +29,9 @@ Public Class RMLabeleReport2x4V
                     Return
                 End If
             Catch ex As Exception
+                RMC.Abort()
                 GlobalServiceMessage("RMLabeleReport2x4", ex.ToString)
+                Return
             End Try
         Else
             Try
@@ -46,7 +48,9 @@ Public Class RMLabeleReport2x4V
                     Return
                 End If
             Catch ex As Exception
+                RMC.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Return
             End Try
 
 
@@ -103,8 +107,8 @@ Public Class RMLabeleReport2x4V
                         dru("ART_NAZIV") = drCJ("ART_NAZIV")
                         dru("RMZ_TKM") = " "
                         dru("ART_JM") = drCJ("ART_JM")
-                        dru("RMS_VPC") = drCJ("SKC_CIJENABEZ")
-                        dru("RMS_MPC") = drCJ("SKC_CIJENASA")
+                        dru("RMS_VPC") = If(VS <> 2 AndAlso Not KaoMPC, drCJ("SKC_CIJENASA"), drCJ("SKC_CIJENABEZ"))
+                        dru("RMS_MPC") = If(VS <> 2 AndAlso Not KaoMPC, drCJ("SKC_CIJENABEZ"), drCJ("SKC_CIJENASA"))
                         dru("ART_PAKOVANJE") = aa.Pakovanje
                         dru("RMS_UNESENIBARKOD") = ""
                         dru("ART_NAZIV2") = aa.Naziv2
