@@ -61,7 +61,9 @@ Public Class RMLabeleReport3x7I
 
             Catch ex As Exception
 
+                virtualCloud.Abort()
                 Call GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
 
             End Try
         Else
@@ -90,7 +92,9 @@ Public Class RMLabeleReport3x7I
                 Next
                 ds.Tables("RobnoTablica").AcceptChanges()
             Catch ex As Exception
+                virtualCloud.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
 
         End If
@@ -119,6 +123,7 @@ Public Class RMLabeleReport3x7I
                     ds.Tables(0).Rows(br).Item("RMS_UNESENIBARKOD") = objBar.DajPrviBarKod_LINQ()
                 Catch ex As Exception
                     lblKM.Text = ex.Message
+                    objBar.Dispose()
                     Exit Sub
                 End Try
                 objBar.Dispose()
@@ -186,7 +191,7 @@ Public Class RMLabeleReport3x7I
                         newrow.Item("ART_PAKOVANJE") = 1
                         newrow.Item("ART_JM") = row.Item("ART_JM")
                         newrow.Item("RMS_VPC") = row.Item("SKC_CIJENABEZ")
-                        newrow.Item("RMS_MPC") = row.Item("SKC_CIJENASA")
+                        newrow.Item("RMS_MPC") = If(VS <> 2 AndAlso Not KaoMPC, row.Item("SKC_CIJENABEZ"), row.Item("SKC_CIJENASA"))
                         ds.Tables(0).Rows.Add(newrow)
                     End If
                 End If
