@@ -12,8 +12,9 @@ Public Class RMLabeleReport3x8BH
 
         If DT Is Nothing Then
 
+            Dim wc As CloudRMServisi.CloudRMServisiClient = Nothing
             Try
-                Dim wc As New CloudRMServisi.CloudRMServisiClient
+                wc = New CloudRMServisi.CloudRMServisiClient
                 Dim ServerMsg As String = String.Empty
                 wc.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
                 wc.ClientCredentials.UserName.Password = gAutoLoginPassword
@@ -32,7 +33,9 @@ Public Class RMLabeleReport3x8BH
                     Exit Sub
                 End If
             Catch ex As Exception
+                If wc IsNot Nothing Then wc.Abort()
                 GlobalServiceMessage("RMLabeleReport", ex.ToString)
+                Exit Sub
             End Try
         Else
 
@@ -56,7 +59,9 @@ Public Class RMLabeleReport3x8BH
                     Exit Sub
                 End If
             Catch ex As Exception
+                wc2.Abort()
                 GlobalServiceMessage("RMLabeleReport3x8DC", ex.ToString)
+                Exit Sub
             End Try
 
         End If
@@ -123,8 +128,8 @@ Public Class RMLabeleReport3x8BH
                         Row("RMS_UNESENIBARKOD") = " "
                         Row("ART_PAKOVANJE") = 1
                         Row("ART_JM") = redNasao("ART_JM")
-                        Row("RMS_VPC") = redNasao("SKC_CIJENABEZ")
-                        Row("RMS_MPC") = redNasao("SKC_CIJENASA")
+                        Row("RMS_VPC") = If(VS <> 2 AndAlso Not KaoMPC, redNasao("SKC_CIJENASA"), redNasao("SKC_CIJENABEZ"))
+                        Row("RMS_MPC") = If(VS <> 2 AndAlso Not KaoMPC, redNasao("SKC_CIJENABEZ"), redNasao("SKC_CIJENASA"))
                         ds.Tables(0).Rows.Add(Row)
                     End If
                 End If
