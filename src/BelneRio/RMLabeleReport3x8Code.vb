@@ -38,7 +38,9 @@ Public Class RMLabeleReport3x8Code
                 End If
 
             Catch ex As Exception
+                RMS_svc.Abort()
                 GlobalServiceMessage("RMLabeleReport", ex.ToString)
+                Return
             End Try
 
 
@@ -62,7 +64,9 @@ Public Class RMLabeleReport3x8Code
                 End If
 
             Catch ex As Exception
+                RMS_svc.Abort()
                 GlobalServiceMessage("RMLabeleReport3x8Code", ex.ToString)
+                Return
             End Try
         End If
         Dim i As Integer
@@ -107,11 +111,16 @@ Public Class RMLabeleReport3x8Code
                         dr("RMZ_DOK") = " "
                         dr("ART_NAZIV") = row1("ART_NAZIV")
                         dr("RMZ_TKM") = " "
-                        dr("RMS_UNESENIBARKOD") = " "
+                        dr("RMS_UNESENIBARKOD") = ""
                         dr("ART_PAKOVANJE") = 1
                         dr("ART_JM") = row1("ART_JM")
-                        dr("RMS_VPC") = row1("SKC_CIJENABEZ")
-                        dr("RMS_MPC") = row1("SKC_CIJENASA")
+                        If VS <> 2 AndAlso KaoMPC = False Then
+                            dr("RMS_VPC") = row1("SKC_CIJENASA")
+                            dr("RMS_MPC") = row1("SKC_CIJENABEZ")
+                        Else
+                            dr("RMS_VPC") = row1("SKC_CIJENABEZ")
+                            dr("RMS_MPC") = row1("SKC_CIJENASA")
+                        End If
 
                         ds.Tables(0).Rows.Add(dr)
                     End If
