@@ -58,7 +58,7 @@ Partial Class RMLabeleReport3x8DC3
         'Detail
         '
         Me.Detail.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrLabel21, Me.XrLabel20, Me.XrLabel19, Me.XrLabel17, Me.XrLabel11, Me.XrBarCode1, Me.XrLabel16, Me.lblDrzava, Me.XrLabel4, Me.XrLabel15, Me.XrLine1, Me.XrLabel13, Me.XrLabel12, Me.XrLabel10, Me.XrLabel9, Me.XrLabel7, Me.XrLabel6, Me.lblMojaFirma2, Me.lblMojaFirma, Me.lblTKM, Me.XrLabel2, Me.XrLabel3, Me.XrLabel1, Me.XrLabel5, Me.lblKM, Me.lblJM, Me.fldMPC})
-        Me.Detail.HeightF = 145.0!
+        Me.Detail.HeightF = 141.625!
         Me.Detail.MultiColumn.ColumnCount = 3
         Me.Detail.MultiColumn.ColumnSpacing = 4.0!
         Me.Detail.MultiColumn.ColumnWidth = 262.0!
