@@ -35,8 +35,10 @@ Optional PopustPos As Decimal = 0)
             'Standardno ..
             '------------------------
 
+            Dim M As CloudRMServisi.CloudRMServisiClient = Nothing
+
             Try
-                Dim M As New CloudRMServisi.CloudRMServisiClient
+                M = New CloudRMServisi.CloudRMServisiClient
 
                 '-----------------------------------------------------------
                 'Reports ..
@@ -66,7 +68,9 @@ Optional PopustPos As Decimal = 0)
 
 
             Catch ex As Exception
+                If M IsNot Nothing Then M.Abort()
                 GlobalServiceMessage("RMLabeleReport", ex.ToString())
+                Exit Sub
             End Try
 
         Else
@@ -106,7 +110,9 @@ Optional PopustPos As Decimal = 0)
                 End If
 
             Catch ex As Exception
+                M.Abort()
                 GlobalServiceMessage("RMLabeleReport3x8DC3", ex.ToString)
+                Exit Sub
             End Try
 
         End If
@@ -192,7 +198,7 @@ Optional PopustPos As Decimal = 0)
                         NR.Item("RMS_UNESENIBARKOD") = " "
                         NR.Item("ART_PAKOVANJE") = 1
                         NR.Item("ART_JM") = dr.Item("ART_JM")
-                        NR.Item("RMS_VPC") = dr.Item("SKC_CIJENABEZ")
+                        NR.Item("RMS_VPC") = If(PopustPos = 0, dr.Item("SKC_CIJENASA"), FMDec(dr.Item("SKC_CIJENASA") * (1 - PopustPos / 100), 2))
                         NR.Item("RMS_MPC") = dr.Item("SKC_CIJENASA")
 
                         dsLabele.Tables(0).Rows.Add(NR)
