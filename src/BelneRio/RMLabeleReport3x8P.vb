@@ -46,7 +46,9 @@ Public Class RMLabeleReport3x8P
                 End If
 
             Catch exc As Exception
+                CloudRM.Abort()
                 GlobalServiceMessage("RMLabeleReport3x9", exc.ToString)
+                Exit Sub
             End Try
 
         Else
@@ -74,7 +76,9 @@ Public Class RMLabeleReport3x8P
                 End If
 
             Catch exc As Exception
+                CloudRM.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", exc.ToString)
+                Exit Sub
             End Try
 
         End If
@@ -105,6 +109,7 @@ Public Class RMLabeleReport3x8P
                     ' The error text goes into lblKM, and exiting skips the line that later
                     ' overwrites it.
                     lblKM.Text = exc.Message
+                    BC.Dispose()
                     Exit Sub
                 End Try
 
@@ -162,7 +167,7 @@ Public Class RMLabeleReport3x8P
                         newrow("ART_PAKOVANJE") = 1
                         newrow("ART_JM") = rowCijene("ART_JM")
                         newrow("RMS_VPC") = rowCijene("SKC_CIJENABEZ")
-                        newrow("RMS_MPC") = rowCijene("SKC_CIJENASA")
+                        newrow("RMS_MPC") = If(VS <> 2 AndAlso Not KaoMPC, rowCijene("SKC_CIJENABEZ"), rowCijene("SKC_CIJENASA"))
                         ds.Tables(0).Rows.Add(newrow)
                     End If
                 End If
