@@ -53,9 +53,11 @@ Partial Public Class RMNarucenoIsporucenoReport
                     Exit Sub
                 End If
             Catch ex As Exception
-                ' An exception from the call is only reported, and execution continues with
-                ' whatever Izv1 holds.
+                ' An exception from the call is reported, the channel is aborted and the build
+                ' stops here.
+                CloudRM.Abort()
                 GlobalServiceMessage("RMNarucenoIsporuceno", ex.ToString)
+                Exit Sub
             End Try
 
 
