@@ -71,7 +71,11 @@ Partial Public Class RMNarudzbeKupacaForm
     End Sub
 
     Private Sub HandleCallBackComboi(ByVal rezult As IAsyncResult)
-
+        Try
+            CType(rezult.AsyncState, ComboDelegat).EndInvoke(rezult)
+        Catch ex As Exception
+            If Me.IsHandleCreated Then Me.BeginInvoke(New Action(Sub() WarningMessage(ex.Message)))
+        End Try
     End Sub
 
 #Region "  context meni rad s dokumentima  "
@@ -150,7 +154,7 @@ Partial Public Class RMNarudzbeKupacaForm
         Dim Putanja As String = String.Empty
         If ID <> 0 Then
             SetHourGlass(True)
-            Dim f As New DocManUploadTempForm
+            Using f As New DocManUploadTempForm
             f.NoviOpis = NoviOpis
             f.Vrsta = 2
             f.DocID = ID
@@ -158,6 +162,7 @@ Partial Public Class RMNarudzbeKupacaForm
             ' the new path.
             f.SetDocCallback = New SetPartnerDelegat(AddressOf UploadIztempCallback)
             f.ShowDialog()
+            End Using
         End If
     End Sub
 
