@@ -36,13 +36,14 @@ Public Class RMNormativReport
 
             ' The service reports failures through ErrMsg rather than by throwing, so the returned
             ' data is used only when ErrMsg stays empty.
+            WS.Close()
             If Not String.IsNullOrEmpty(ErrMsg) Then
                 WarningMessage(ErrMsg)
                 Exit Sub
             End If
-            WS.Close()
 
         Catch ex As Exception
+            WS.Abort()
             WarningMessage(ex.Message)
             Exit Sub
         End Try
