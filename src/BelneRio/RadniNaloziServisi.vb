@@ -40,6 +40,7 @@ Public Class RadniNaloziServisi
         ' Only the date part of Now is used as the day to list.
         deZaDan.EditValue = modPomocneFunkcije.FMDT(Now, DateFormat.ShortDate)
         PopulateGridDnevnihFaktura()
+        modPomocneFunkcije.SetHourGlass(False)
 
         isLoading = False
 
@@ -76,7 +77,7 @@ Public Class RadniNaloziServisi
         Dim stb As New System.Text.StringBuilder
         Dim i As Integer
 
-        i = selektiranO.SelectedCount
+        If selektiranO IsNot Nothing Then i = selektiranO.SelectedCount
         If i = 0 Then
             modPomocneFunkcije.WarningMessage(LR(175, -1) & vbCrLf & LR(1040, -1))
             Exit Sub
