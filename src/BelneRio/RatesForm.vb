@@ -57,7 +57,7 @@ Public Class RatesForm
     End Sub
     Private Sub ButtonsEnabled()          ' prema uslovima koji se testiraju, kontroliraju se buttoni ....
         ' Edit, delete and print depend on this count; Novi has no such guard.
-        If dvRates.Count = 0 Then
+        If dvRates Is Nothing OrElse dvRates.Count = 0 Then
             btnIzmjeni.Enabled = False
             btnBrisi.Enabled = False
             btnPrintaj.Enabled = False
@@ -132,9 +132,11 @@ Public Class RatesForm
             sqlClient.Close()
             ' ------------------------------------------------------------------------
         Catch ex As Net.WebException
+            sqlClient.Abort()
             GlobalServiceMessage("RatesForm-PopulateGridTipKat", ex.ToString)
             Exit Sub
         Catch e As Exception
+            sqlClient.Abort()
             WarningMessage(e.ToString)
             Exit Sub
         End Try
@@ -167,9 +169,11 @@ Public Class RatesForm
             End If
             ' ------------------------------------------------------------------------
         Catch ex As Net.WebException
+            sqlClient.Abort()
             GlobalServiceMessage("exw:RatesForm-PopulateGridRates", ex.ToString)
             Exit Sub
         Catch e As Exception
+            sqlClient.Abort()
             WarningMessage("ex:" & e.ToString)
             Exit Sub
         End Try
@@ -190,9 +194,11 @@ Public Class RatesForm
             sqlClient.Close()
             ' ------------------------------------------------------------------------
         Catch ex As Net.WebException
+            sqlClient.Abort()
             GlobalServiceMessage("RatesForm-PopulateCBOUsluge", ex.ToString)
             Exit Sub
         Catch e As Exception
+            sqlClient.Abort()
             WarningMessage(e.ToString)
             Exit Sub
         End Try
@@ -318,9 +324,11 @@ Public Class RatesForm
             sqlClient.Close()
             ' ------------------------------------------------------------------------
         Catch ex As Net.WebException
+            sqlClient.Abort()
             GlobalServiceMessage("RatesForm-LoadFields", ex.ToString)
             Exit Sub
         Catch e As Exception
+            sqlClient.Abort()
             WarningMessage(e.ToString)
             Exit Sub
         End Try
@@ -394,9 +402,11 @@ Public Class RatesForm
                     Exit Sub
                 End If
             Catch ex As Net.WebException
+                sqlClient.Abort()
                 GlobalServiceMessage("RatesForm-Brisi", ex.ToString)
                 Exit Sub
             Catch e As Exception
+                sqlClient.Abort()
                 WarningMessage(e.ToString)
                 Exit Sub
             End Try
@@ -535,9 +545,11 @@ Public Class RatesForm
             sqlClient.Close()
             ' ------------------------------------------------------------------------
         Catch ex As Net.WebException
+            sqlClient.Abort()
             GlobalServiceMessage("RatesForm-Snimi", ex.ToString)
             Exit Sub
         Catch e As Exception
+            sqlClient.Abort()
             WarningMessage(e.ToString)
             Exit Sub
         End Try
