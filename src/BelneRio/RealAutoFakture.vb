@@ -525,8 +525,8 @@ Public Class RealAutoFakture
             End Try
 
             Try
-                ' An exception from here on, for example a result with no table, is caught by the
-                ' empty Catch and the grid keeps what it showed before.
+                ' An exception from here on, for example a result with no table, is caught below,
+                ' where the grid is emptied and its ticks cleared before the error is shown.
                 GCFakture.DataSource = ds.Tables(0)
 
                 ' The check column is set up only on the first preview; later previews reuse it on
@@ -556,7 +556,11 @@ Public Class RealAutoFakture
 
                 ds.Dispose()
             Catch ex As Exception
-
+                If selektiranO IsNot Nothing Then
+                    selektiranO.ClearSelection()
+                End If
+                GCFakture.DataSource = Nothing
+                MsgBox(ex.Message)
             End Try
 
 
