@@ -344,6 +344,7 @@ Public Class RealObjektiForm
                     ' a failed delete leaves the grid unchanged; the view drops the row with the
                     ' table.
                     dsMain.Tables(0).Rows.Remove(GView.GetDataRow(myRowIndex)) 'Odmah pobrisat i iz dsMAin da ne mora ponovno bit retrieveAll
+                    ButtonsEnabled()
 
                     ' When the first row is deleted, selection is left to the grid.
                     If myRowIndex > 0 And dvMain.Count > 0 Then
@@ -480,7 +481,7 @@ Public Class RealObjektiForm
         End If
     End Sub
 
-    Private Sub TEXTKontrole_GotFocus(sender As System.Object, e As System.EventArgs) Handles txtNaziv2.GotFocus, txtNaziv.GotFocus, txtID.GotFocus, cboSkladiste.GotFocus, teEnd.GotFocus, teEnd.GotFocus
+    Private Sub TEXTKontrole_GotFocus(sender As System.Object, e As System.EventArgs) Handles txtNaziv2.GotFocus, txtNaziv.GotFocus, txtID.GotFocus, cboSkladiste.GotFocus, teStart.GotFocus, teEnd.GotFocus
         ' Selecting all on focus lets typing replace the old value.
         sender.SelectAll()
     End Sub
