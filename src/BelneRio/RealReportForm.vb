@@ -197,6 +197,8 @@ Public Class RealReportForm
         User_Sett.Value2 = 0
         GetUser.UserSettings.Save(User_Sett, GetUser.UserID & "|" & Me.Name.ToString & "|" & "StartUp")
 
+        PivotGrid.SaveLayoutToXml(putDoXML)
+
     End Sub
 
     Private Sub DeleteUserSettings()
