@@ -402,7 +402,7 @@ Partial Class ResourcesForm
         Me.TLO.ColumnCount = 2
         Me.TLO.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
         Me.TLO.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
-        Me.TLO.Controls.Add(Me.GCStruktura, 0, 1)
+        Me.TLO.Controls.Add(Me.GCStruktura, 1, 1)
         Me.TLO.Controls.Add(Me.PG, 0, 0)
         Me.TLO.Controls.Add(Me.GCRates, 0, 1)
         Me.TLO.Location = New System.Drawing.Point(12, 38)
