@@ -187,6 +187,8 @@ Public Class ResourcesForm
         Catch ex As Exception
             WarningMessage(ex.ToString)
             Exit Sub
+        Finally
+            If WSR.State <> System.ServiceModel.CommunicationState.Closed Then WSR.Abort()
         End Try
 
 
@@ -292,6 +294,8 @@ Public Class ResourcesForm
         Catch ex As Exception
             WarningMessage(ex.ToString)
             Exit Sub
+        Finally
+            If WSR.State <> System.ServiceModel.CommunicationState.Closed Then WSR.Abort()
         End Try
 
 
@@ -351,6 +355,8 @@ Public Class ResourcesForm
         Catch ex As Exception
             WarningMessage(ex.ToString)
             Exit Sub
+        Finally
+            If WSR.State <> System.ServiceModel.CommunicationState.Closed Then WSR.Abort()
         End Try
 
 
@@ -467,6 +473,8 @@ Public Class ResourcesForm
         Catch ex As Exception
             WarningMessage(ex.ToString)
             Exit Sub
+        Finally
+            If WSR.State <> System.ServiceModel.CommunicationState.Closed Then WSR.Abort()
         End Try
 
         GCRates.DataSource = Rezultat.Tables(0)
@@ -524,6 +532,8 @@ Public Class ResourcesForm
         Catch ex As Exception
             WarningMessage(ex.ToString)
             Exit Sub
+        Finally
+            If WSR.State <> System.ServiceModel.CommunicationState.Closed Then WSR.Abort()
         End Try
 
         Dim Uk As Integer = Rezultat.Tables(0).Rows.Count - 1
@@ -621,20 +631,26 @@ Public Class ResourcesForm
     Private Sub cboDoDat_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboDoDat.EditValueChanged
         If isLoading = True Then Exit Sub
         If ceSobe.Checked Then
-            PopulatePG_Po_Sobama()
+            If ceOverBooking.Checked = False Then PopulatePG_Po_Sobama() Else PopulatePG_Po_Sobama_OverBooking()
         Else
-            PopulatePG_Po_TipKat2()
+            If ceOverBooking.Checked = False Then PopulatePG_Po_TipKat2() Else PopulatePG_Po_TipKat_OverBooking()
         End If
+
+        PopulateGV()
+        PopulateGVStruktura()
     End Sub
 
     Private Sub cboOdDat_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboOdDat.EditValueChanged
         ' Provjera da li se crta
         If isLoading = True Then Exit Sub
         If ceSobe.Checked Then
-            PopulatePG_Po_Sobama()
+            If ceOverBooking.Checked = False Then PopulatePG_Po_Sobama() Else PopulatePG_Po_Sobama_OverBooking()
         Else
-            PopulatePG_Po_TipKat2()
+            If ceOverBooking.Checked = False Then PopulatePG_Po_TipKat2() Else PopulatePG_Po_TipKat_OverBooking()
         End If
+
+        PopulateGV()
+        PopulateGVStruktura()
     End Sub
 
     Private Sub PG_FieldValueDisplayText(ByVal sender As Object, ByVal e As DevExpress.XtraPivotGrid.PivotFieldDisplayTextEventArgs) Handles PG.FieldValueDisplayText
@@ -921,6 +937,7 @@ Public Class ResourcesForm
 
         ' Try
         Try
+            Me.GView.RestoreLayoutFromXml(putDoXML)
             With Me
                 .StartPosition = GetUser.UserSettings(GetUser.UserID & "|" & Me.Name.ToString & "|StartUp").Value1
                 .ClientSize = New System.Drawing.Size(GetUser.UserSettings(GetUser.UserID & "|" & Me.Name.ToString & "|Size").Value1, GetUser.UserSettings(GetUser.UserID & "|" & Me.Name.ToString & "|Size").Value2)
@@ -1227,6 +1244,7 @@ Public Class ResourcesForm
             RuleMonth = CStr(PG.GetFieldValue(Me.f_Broj, J))
 
             For I = 0 To Me.PG.Cells.ColumnCount - 1
+                If PG.Cells.GetCellInfo(I, J).ColumnValueType <> PivotGridValueType.Value Then Continue For
                 ' A cell equal to "1" counts toward the second column. An empty cell counts toward
                 ' the third. Any other value counts toward neither.
                 If PG.GetCellValue(I, J) = "1" Then br_zaz += 1 : UkSlobodno += 1 Else If NullToPrazno(PG.GetCellValue(I, J)) = "" Then br_sl += 1 : UkZauzeto += 1
@@ -1307,6 +1325,7 @@ Public Class ResourcesForm
             br_sl = 0
             RuleMonth = CStr(PG.GetFieldValue(Me.f_Broj, J))
             For I = 0 To Me.PG.Cells.ColumnCount - 1
+                If PG.Cells.GetCellInfo(I, J).ColumnValueType <> PivotGridValueType.Value Then Continue For
                 If PG.GetCellValue(I, J) = "1" Then br_zaz += 1 : UkSlobodno += 1 Else If NullToPrazno(PG.GetCellValue(I, J)) = "" Then br_sl += 1 : UkZauzeto += 1
             Next
             Odgovor &= "Soba:" & RuleMonth & "  Slobodno:" & br_zaz & "  Zauzeto:" & br_sl & "  %:" & FormatNumber(br_sl / UkDana * 100, 2) & vbCrLf
@@ -1350,7 +1369,8 @@ Public Class ResourcesForm
             br_sl = 0
             RuleMonth = CStr(PG.GetFieldValue(Me.f_Broj, J))
             For I = 0 To Me.PG.Cells.ColumnCount - 1
-                ' Unlike Info_DT, every cell that is not "1" counts toward the second total,
+                If PG.Cells.GetCellInfo(I, J).ColumnValueType <> PivotGridValueType.Value Then Continue For
+                ' Unlike Info_DT, every day cell that is not "1" counts toward the second total,
                 ' including empty and negative cells.
                 If PG.GetCellValue(I, J) = "1" Then br_zaz += 1 : UkSlobodno += 1 Else br_sl += 1 : UkZauzeto += 1
             Next

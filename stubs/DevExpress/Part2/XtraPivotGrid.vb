@@ -91,6 +91,7 @@ Namespace DevExpress.XtraPivotGrid
 
     Public Enum PivotGridValueType
         [Value]
+        [Total]
         [GrandTotal]
     End Enum
 
@@ -212,11 +213,19 @@ Namespace DevExpress.XtraPivotGrid
 
     Public Class PivotCellBaseEventArgs
         Private ReadOnly _owner As PivotGridControl
+        Private ReadOnly _column As Integer
         Private ReadOnly _row As Integer
-        Friend Sub New(owner As PivotGridControl, row As Integer)
+        Friend Sub New(owner As PivotGridControl, column As Integer, row As Integer)
             _owner = owner
+            _column = column
             _row = row
         End Sub
+        ' Whether the cell's column is a value column, a total or the grand total.
+        Public ReadOnly Property ColumnValueType As PivotGridValueType
+            Get
+                Return _owner.ColumnValueType(_column)
+            End Get
+        End Property
         ' The total of the data field over the whole row.
         Public Function GetColumnGrandTotal(dataField As PivotGridField) As Object
             Return _owner.RowGrandTotal(_row, dataField)
@@ -251,7 +260,7 @@ Namespace DevExpress.XtraPivotGrid
             End Get
         End Property
         Public Function GetCellInfo(columnIndex As Integer, rowIndex As Integer) As PivotCellBaseEventArgs
-            Return New PivotCellBaseEventArgs(_owner, rowIndex)
+            Return New PivotCellBaseEventArgs(_owner, columnIndex, rowIndex)
         End Function
     End Class
 
@@ -543,6 +552,12 @@ Namespace DevExpress.XtraPivotGrid
                 Return CellColumns(index).Key(ci)
             End If
             Return Nothing
+        End Function
+
+        Friend Function ColumnValueType(columnIndex As Integer) As PivotGridValueType
+            EnsureResult()
+            If columnIndex < 0 OrElse columnIndex >= CellColumns.Count OrElse Not CellColumns(columnIndex).IsTotal Then Return PivotGridValueType.Value
+            Return If(IsGrand(True, CellColumns(columnIndex).Depth), PivotGridValueType.GrandTotal, PivotGridValueType.Total)
         End Function
 
         Friend Function RowGrandTotal(rowIndex As Integer, dataField As PivotGridField) As Object
