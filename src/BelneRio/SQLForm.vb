@@ -289,6 +289,7 @@ Public Class SQLForm
             End If
             '
         Catch ex As Exception
+            x.Abort()
             WarningMessage("ex:" + strMsg + vbCrLf + ex.Message)
             SetHourGlass(False)
             Exit Sub
@@ -349,6 +350,7 @@ Public Class SQLForm
                 x.Abort()
             End If
         End Try
+        GView.Columns.Clear()
         GControl.DataSource = ret.Tables(0)
     End Sub
 
@@ -375,6 +377,7 @@ Public Class SQLForm
                 x.Abort()
             End If
         End Try
+        GView.Columns.Clear()
         GControl.DataSource = ret.Tables(0)
     End Sub
 
@@ -625,6 +628,7 @@ Public Class SQLForm
             ' shown in the grid.
             If ceDD.Checked = True AndAlso strGreske = "" Then 'Downnload
                 Me.Text = myTitle + " (" + CStr(DateDiff(DateInterval.Second, cStart, Now)) + " sec.)"
+                SetHourGlass(False)
                 Save_Data(tRet, vIsZip)
                 Exit Sub
             End If
@@ -679,6 +683,7 @@ Public Class SQLForm
         End If
         '
         GView.Columns.Clear()
+        GView.GroupSummary.Clear()
         GControl.DataSource = Nothing
         GControl.DataSource = DTRet
         '
