@@ -156,6 +156,7 @@ Public Class SSInventuraSta
             lbnSifra.Text = ""
         End If
         frmAS.Close()
+        frmAS.Dispose()
     End Sub
 
     Private Sub SifraCallback(ByVal Sifra As String, ByVal Naziv As String)
