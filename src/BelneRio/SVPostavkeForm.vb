@@ -220,6 +220,7 @@ Public Class SVPostavkeForm
             Call ClearFields()
             Call LockBasicWindow(True)
             cmdDefault.Visible = True
+            lblServis.Visible = True
             Call LoadFields()
         End If
 
