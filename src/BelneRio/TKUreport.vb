@@ -32,7 +32,9 @@ Public Class TKUReport
                 Exit Sub
             End If
         Catch ex As Exception
+            reportClient.Abort()
             GlobalServiceMessage("TKUReport", ex.ToString)
+            Exit Sub
         End Try
 
         Dim Skl As classSklad
