@@ -309,6 +309,7 @@ Partial Public Class POSForm
         If bRazmjenaUToku = True Then Exit Sub
         bRazmjenaUToku = True
 
+        Try
         If gOnlineOffLine = 1 Then
             PrikaziProgres2Formu("Slanje računa u toku...molimo pričekajte")
             If FiskVrstaG = FiskalniPrinter.NSC OrElse FiskVrstaG = FiskalniPrinter.CONFIG Then
@@ -373,14 +374,16 @@ Partial Public Class POSForm
             ' Runs after both a successful and a failed send, because the Catch above does not
             ' rethrow.
             pk.Dispose()
-            ZatvoriProgres2Formu()
         Else
             ' A call from the background passes False here, so nothing is shown while offline.
             If saPorukomZaOffline = True Then
                 OpcijaNijeDostupnaUOffLine()
             End If
         End If
+        Finally
+        ZatvoriProgres2Formu()
         bRazmjenaUToku = False
+        End Try
     End Sub
 
 

@@ -105,6 +105,7 @@ Partial Public Class TouchPOSForm
 
         Dim clPos As New classPOSKasa
 
+        Try
         dsRacuni = clPos.PripremiRazmjenu(GetKasa.Skladiste)
 
 
@@ -152,6 +153,7 @@ Partial Public Class TouchPOSForm
 
             Catch ex As Exception
 
+                sRMPOS.Abort()
                 ' A failed send leaves the receipts unmarked; the error is shown only when
                 ' IstiThreadPaPrikaziProgres is set, and is otherwise dropped.
                 If IstiThreadPaPrikaziProgres Then
@@ -161,11 +163,13 @@ Partial Public Class TouchPOSForm
             End Try
         End If
 
+        Finally
         clPos.Dispose()
 
         ZatvoriProgres2Formu()
 
         bRazmjenaUToku = False
+        End Try
 
     End Sub
 #End Region
@@ -179,8 +183,7 @@ Partial Public Class TouchPOSForm
             ' setting up thread unsafe property via delegate/invoke method
             Dim d As UpdateUIProgresFormDelegat = New UpdateUIProgresFormDelegat(AddressOf PrikaziProgres2Formu)
             Dim args(0) As Object
-            args(0) = "Slanje" _
-                & vbCr + "računa u toku...molimo pričekajte"
+            args(0) = tekst
 
             Invoke(d, args)
             Exit Sub
@@ -256,6 +259,7 @@ Partial Public Class TouchPOSForm
                 Try
                     stream = cTRING.prekiniracun
                     cTRING.PosaljiServeru(stream, output)
+                    If stream IsNot Nothing Then stream.Dispose()
 
                     stream = cTRING.resetzahtjevanaserveru
                     cTRING.PosaljiServeru(stream, output)
