@@ -50,7 +50,7 @@ Partial Public Class TouchPOSForm
                 ' instructions and the discounts match. Otherwise the item gets its own row with a
                 ' fresh ID. Only the first row with this code is compared.
                 If Not String.IsNullOrWhiteSpace(Instrukcije) OrElse
-                    Not String.IsNullOrWhiteSpace(CType(grd.GetRowCellValue(pozicijaUKarticiFokusa, advRMS_DODATNIOPIS), String)) OrElse
+                    Not String.IsNullOrWhiteSpace(Convert.ToString(grd.GetRowCellValue(pozicijaUKarticiFokusa, advRMS_DODATNIOPIS))) OrElse
                     grd.GetRowCellValue(pozicijaUKarticiFokusa, advRMS_POPUSTPOS) <> popustPos Then
                     pozicijaUKarticiFokusa = -1
                     staID = NewInt()
@@ -188,7 +188,7 @@ Partial Public Class TouchPOSForm
                 .P10_RMS_MARZA = 0
                 .P11_RMS_VPC = myArtikalStruktura.VPC
                 .P12_RMS_MPC = myArtikalStruktura.MPC
-                .P13_RMS_POPUSTPOS = 0
+                .P13_RMS_POPUSTPOS = CDec(grd.GetFocusedRowCellValue(advRMS_POPUSTPOS))
                 .P14_RMS_POPUSTV = 0
                 .P18_RMS_POREZPOS = CDec(myArtikalStruktura.PorezPos)
                 .PreracunFaktSta("ceMPC", myVS, 0, 0)
