@@ -63,6 +63,7 @@ Public Class UtroseniMaterijalPRO
                     e.Cancel = True
                 End If
                 ArtikliFm.Close()
+                ArtikliFm.Dispose()
 
             End If
             cArtikal.Dispose()
@@ -125,6 +126,7 @@ Public Class UtroseniMaterijalPRO
                 End If
 
             Catch ex As Exception
+                CloudRM5.Abort()
                 MsgBox(ex.ToString)
                 Exit Sub
             End Try
