@@ -311,6 +311,7 @@ Partial Public Class VirmaniForm
             Dim sRet As String = String.Empty
             Try
                 sRet = Klijent.Virmani_Import_Subvencije(gFirmaGUID, ds)
+                Klijent.Close()
                 ' An empty reply means success. Any other text is shown to the user as a report,
                 ' and the grid is still reloaded.
                 If String.IsNullOrEmpty(sRet) Then
@@ -325,6 +326,7 @@ Partial Public Class VirmaniForm
                 PopulateGrid()
             Catch ex As Exception
                 SetHourGlass(False)
+                Klijent.Abort()
                 GlobalServiceMessage("ExcellCallBack_Artikli_ImportExcel_Novi", ex.ToString)
             End Try
         End If
@@ -410,6 +412,7 @@ Partial Public Class VirmaniForm
 
             Catch ex As Exception
                 System.Windows.Forms.Cursor.Current = Windows.Forms.Cursors.Default
+                Klijent.Abort()
                 GlobalServiceMessage("VirmaniForm-PromjenaRacunaCallBack", ex.ToString)
                 Exit Sub
             End Try
@@ -629,8 +632,8 @@ Partial Public Class VirmaniForm
         If String.IsNullOrEmpty(txtVI_UPLATIO.Text) Then
             txtVI_UPLATIO.Text = GetFirma.FirmaIme & "," & GetFirma.Adresa & "," & GetFirma.Tel
             txtVI_MJESTO.Text = GetFirma.GradIme
-            ' The salary account goes into the label only when the label has no text.
-            If String.IsNullOrEmpty(lblVI_RAC1.Text) Then lblVI_RAC1.Text = GetFirma.RacunPlate
+            ' The salary account goes into the payer account field only when that field has no text.
+            If String.IsNullOrEmpty(txtVI_RAC1.Text) Then txtVI_RAC1.Text = GetFirma.RacunPlate
         End If
     End Sub
 
