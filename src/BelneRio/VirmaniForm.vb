@@ -110,6 +110,7 @@ Partial Public Class VirmaniForm
 
         myPort = strValue
 
+        If myReg IsNot Nothing Then myReg.Close()
         Try
             myReg = Registry.CurrentUser.OpenSubKey("Software\lorneTra\BelneRio", False)
             strValue = myReg.GetValue("VirmaniDOS_Header", "0")
@@ -121,6 +122,7 @@ Partial Public Class VirmaniForm
         myHeader = CShort(strValue)
 
 
+        If myReg IsNot Nothing Then myReg.Close()
         Try
             myReg = Registry.CurrentUser.OpenSubKey("Software\lorneTra\BelneRio", False)
             strValue = myReg.GetValue("VirmaniDOS_Footer", "2")
@@ -300,8 +302,20 @@ Partial Public Class VirmaniForm
         Dim myText As String = ""
         myText = FISKData.ToString
 
-        myText = XYFisk(myText, True)
-        File.WriteAllText(tmpFile, myText)
+        ' The two position bytes after each ESC "$" are kept as they are; only the text around them
+        ' is transliterated and upper-cased.
+        Dim dijelovi() As String = myText.Split(Chr(27))
+        For j As Integer = 0 To dijelovi.Length - 1
+            If j > 0 AndAlso dijelovi(j).StartsWith("$") AndAlso dijelovi(j).Length >= 3 Then
+                dijelovi(j) = dijelovi(j).Substring(0, 3) & XYFisk(dijelovi(j).Substring(3), True)
+            Else
+                dijelovi(j) = XYFisk(dijelovi(j), True)
+            End If
+        Next
+        myText = String.Join(Chr(27), dijelovi)
+        ' Latin-1 writes each character below 256 as that one byte, so the position bytes reach the
+        ' port unchanged.
+        File.WriteAllText(tmpFile, myText, System.Text.Encoding.GetEncoding(28591))
 
         Try
             ' The port name read from the registry is the copy target, so the file's bytes go to
@@ -315,7 +329,7 @@ Partial Public Class VirmaniForm
 
     End Sub
     ''' <summary>
-    ''' Places each account character by putting ESC, "$" and its computed position as text in front
+    ''' Places each account character by putting ESC, "$" and its computed position as two bytes in front
     ''' of it, rather than padding with spaces. An empty input gives an empty result.
     ''' </summary>
     Private Function SpejsirajRN_Epson(ByVal Ulaz As String) As String
@@ -327,7 +341,7 @@ Partial Public Class VirmaniForm
             ' sixtieths of an inch (60 / 25.4 per mm), rounded by CInt. For example, i = 1 gives
             ' 117 and i = 2 gives 127, so the digits sit about 4 mm apart.
             TMP = CInt(108 + i * 4 * 60 / 25.4)
-            Rez = Rez & Chr(27) & "$" & TMP & Ulaz.Substring(i, 1)
+            Rez = Rez & Chr(27) & "$" & ChrW(CInt(TMP) Mod 256) & ChrW(CInt(TMP) \ 256) & Ulaz.Substring(i, 1)
 
         Next i
 
