@@ -225,14 +225,14 @@ Public Class VirmaniPlateForm
 
             myGodina = CInt(gView.GetRowCellValue(iRow, colPLZ_GODINA))
 
-            ' The string is built day/month/year, so CDate relies on the current culture reading
-            ' the day first. In another order, day and month swap or the parse fails.
-            myDatum = CDate("1/" & myMjesec & "/" & myGodina)
+            ' The date is built from year, month and day directly, so it does not depend on the
+            ' current culture.
+            myDatum = New Date(myGodina, myMjesec, 1)
             deOdDatuma.EditValue = FMDT(myDatum, DateFormat.ShortDate)
 
             ' DaysInMonth gives the last day, leap years included: month 2 gives 29 in a leap year
             ' and 28 otherwise.
-            myDatum = CDate(Date.DaysInMonth(myGodina, myMjesec) & "/" & myMjesec & "/" & myGodina)
+            myDatum = New Date(myGodina, myMjesec, Date.DaysInMonth(myGodina, myMjesec))
             deDoDatuma.EditValue = FMDT(myDatum, DateFormat.ShortDate)
         Else
             ' For contracts, MJESEC holds a full date, and the period is the whole month of that
@@ -240,10 +240,10 @@ Public Class VirmaniPlateForm
             myMjesec = Month(CDate(gView.GetRowCellValue(iRow, colMJESEC)))
             myGodina = Year(CDate(gView.GetRowCellValue(iRow, colMJESEC)))
 
-            myDatum = CDate("1/" & myMjesec & "/" & myGodina)
+            myDatum = New Date(myGodina, myMjesec, 1)
             deOdDatuma.EditValue = FMDT(myDatum, DateFormat.ShortDate)
 
-            myDatum = CDate(Date.DaysInMonth(myGodina, myMjesec) & "/" & myMjesec & "/" & myGodina)
+            myDatum = New Date(myGodina, myMjesec, Date.DaysInMonth(myGodina, myMjesec))
             deDoDatuma.EditValue = FMDT(myDatum, DateFormat.ShortDate)
         End If
 
@@ -275,6 +275,7 @@ Public Class VirmaniPlateForm
                 WarningMessage(myERR)
             End If
         Catch ex As Exception
+            myclient.Abort()
             GlobalServiceMessage("PlateEvidencijaForm_PopulateGridPeriod", ex.ToString)
         End Try
 
