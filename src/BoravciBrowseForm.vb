@@ -26,9 +26,11 @@ Public Class BoravciBrowseForm
             CHS.Close()
         Catch exWeb As System.Net.WebException
             ' On a failed call the method returns before binding, so the grid stays empty.
+            CHS.Abort()
             GlobalServiceMessage("BoravciBrowseForm-PopulateGrid", exWeb.ToString)
             Exit Sub
         Catch ex As Exception
+            CHS.Abort()
             WarningMessage(ex.ToString)
             Exit Sub
         End Try
