@@ -1192,7 +1192,7 @@ Partial Class BudgetIzvrsenjeReport
         Me.XrLabel42.StylePriority.UseFont = False
         Me.XrLabel42.StylePriority.UseTextAlignment = False
         XrSummary63.FormatString = "{0:n2}"
-        XrSummary63.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        XrSummary63.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel42.Summary = XrSummary63
         Me.XrLabel42.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         '
@@ -1210,7 +1210,7 @@ Partial Class BudgetIzvrsenjeReport
         Me.XrLabel43.StylePriority.UseFont = False
         Me.XrLabel43.StylePriority.UseTextAlignment = False
         XrSummary64.FormatString = "{0:n2}"
-        XrSummary64.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        XrSummary64.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel43.Summary = XrSummary64
         Me.XrLabel43.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         '
@@ -1228,7 +1228,7 @@ Partial Class BudgetIzvrsenjeReport
         Me.XrLabel44.StylePriority.UseFont = False
         Me.XrLabel44.StylePriority.UseTextAlignment = False
         XrSummary65.FormatString = "{0:n2}"
-        XrSummary65.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        XrSummary65.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel44.Summary = XrSummary65
         Me.XrLabel44.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         '
@@ -1246,7 +1246,7 @@ Partial Class BudgetIzvrsenjeReport
         Me.XrLabel45.StylePriority.UseFont = False
         Me.XrLabel45.StylePriority.UseTextAlignment = False
         XrSummary66.FormatString = "{0:n2}"
-        XrSummary66.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        XrSummary66.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel45.Summary = XrSummary66
         Me.XrLabel45.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         '
@@ -1264,7 +1264,7 @@ Partial Class BudgetIzvrsenjeReport
         Me.XrLabel46.StylePriority.UseFont = False
         Me.XrLabel46.StylePriority.UseTextAlignment = False
         XrSummary67.FormatString = "{0:n2}"
-        XrSummary67.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        XrSummary67.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel46.Summary = XrSummary67
         Me.XrLabel46.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         '
@@ -1282,7 +1282,7 @@ Partial Class BudgetIzvrsenjeReport
         Me.XrLabel47.StylePriority.UseFont = False
         Me.XrLabel47.StylePriority.UseTextAlignment = False
         XrSummary68.FormatString = "{0:n2}"
-        XrSummary68.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        XrSummary68.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel47.Summary = XrSummary68
         Me.XrLabel47.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         '
@@ -1300,7 +1300,7 @@ Partial Class BudgetIzvrsenjeReport
         Me.XrLabel48.StylePriority.UseFont = False
         Me.XrLabel48.StylePriority.UseTextAlignment = False
         XrSummary69.FormatString = "{0:n2}"
-        XrSummary69.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        XrSummary69.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel48.Summary = XrSummary69
         Me.XrLabel48.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         '
@@ -1318,7 +1318,7 @@ Partial Class BudgetIzvrsenjeReport
         Me.XrLabel49.StylePriority.UseFont = False
         Me.XrLabel49.StylePriority.UseTextAlignment = False
         XrSummary70.FormatString = "{0:n2}"
-        XrSummary70.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        XrSummary70.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel49.Summary = XrSummary70
         Me.XrLabel49.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         '
@@ -1336,7 +1336,7 @@ Partial Class BudgetIzvrsenjeReport
         Me.XrLabel50.StylePriority.UseFont = False
         Me.XrLabel50.StylePriority.UseTextAlignment = False
         XrSummary71.FormatString = "{0:n2}"
-        XrSummary71.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        XrSummary71.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel50.Summary = XrSummary71
         Me.XrLabel50.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         '
@@ -1355,7 +1355,7 @@ Partial Class BudgetIzvrsenjeReport
         Me.XrLabel51.StylePriority.UseFont = False
         Me.XrLabel51.StylePriority.UseTextAlignment = False
         XrSummary72.FormatString = "{0:n2}"
-        XrSummary72.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        XrSummary72.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel51.Summary = XrSummary72
         Me.XrLabel51.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         '
