@@ -28,10 +28,11 @@ Public Class BudgetIzvrsenjeReport
             End If
 
         Catch ex As System.Net.WebException
-
+            cloudGk.Abort()
             GlobalServiceMessage("BudgetIzvrsenjeReport", ex.ToString)
             Exit Sub
         Catch ex As System.Exception
+            cloudGk.Abort()
             WarningMessage("BudgetIzvrsenjeReport-->" & ex.ToString)
             Exit Sub
         End Try
@@ -99,10 +100,10 @@ Public Class BudgetIzvrsenjeReport
         txtMojaFirma.Text = GetFirma.FirmaIme
         txtCopyRight.Text = My.Application.Info.Copyright
         If GetFirma.DatumNaDokumentima Then
-            ' An empty Prezime makes Substring throw.
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            ' An empty Prezime gives an empty initial.
+            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, Math.Min(1, GetUser.Prezime.Length)) & ". " & Now
         Else
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, Math.Min(1, GetUser.Prezime.Length)) & ". "
         End If
 
     End Sub
