@@ -42,8 +42,10 @@ Public Class BudgetObrazac1316Report
             CloudBudzetSQL.Close()
 
         Catch ex As Exception
+            CloudBudzetSQL.Abort()
             ErrMSG = ex.ToString
-            ' A thrown error ends construction here, before any label or data is set.
+            ' A thrown error ends construction here, after the title shows it and before any other label or data is set.
+            lblTitle.Text = ErrMSG
             Return
         End Try
 
@@ -62,18 +64,20 @@ Public Class BudgetObrazac1316Report
         DS_Reports1.Tables.Add(dtBudzet.Tables(0).Copy)
         DS_Reports1.Tables.Add(dtBudzet.Tables(1).Copy)
 
-        ' Tables(1) must hold at least one row; its POM_ columns feed the header.
-        lblNadleznoMinistrastvo.Text = dtBudzet.Tables(1).Rows(0).Item("POM_VECINSKIVLASNIK")
+        ' Tables(1)'s POM_ columns feed the header; without a row, or where a field is null, the label
+        ' stays empty.
+        Dim Definicija As DataRow = If(dtBudzet.Tables(1).Rows.Count > 0, dtBudzet.Tables(1).Rows(0), dtBudzet.Tables(1).NewRow)
+        lblNadleznoMinistrastvo.Text = NullToPrazno(Definicija("POM_VECINSKIVLASNIK"))
         lblPotrosackaJedinica.Text = GetFirma.FirmaIme
         lblOpcina.Text = GetFirma.GradIme
-        lblDjelatnost.Text = dtBudzet.Tables(1).Rows(0).Item("POM_DJELATNOST")
+        lblDjelatnost.Text = NullToPrazno(Definicija("POM_DJELATNOST"))
 
         lblIdentifikacijski.Text = Kockice(GetFirma.JIB)
         lblOperativni.Text = Kockice(GetFirma.PIB)
         lblSifDjelatnosti.Text = Kockice(GetFirma.Statistika)
-        lblFond.Text = dtBudzet.Tables(1).Rows(0).Item("POM_RACUNOVODJA")
-        lblOrganizacijski.Text = dtBudzet.Tables(1).Rows(0).Item("POM_RACUNOVODJAADRESA")
-        lblFunkcionalni.Text = dtBudzet.Tables(1).Rows(0).Item("POM_RACUNOVODJADOZVOLA")
+        lblFond.Text = NullToPrazno(Definicija("POM_RACUNOVODJA"))
+        lblOrganizacijski.Text = NullToPrazno(Definicija("POM_RACUNOVODJAADRESA"))
+        lblFunkcionalni.Text = NullToPrazno(Definicija("POM_RACUNOVODJADOZVOLA"))
 
         lblPeriod.Text = "Period izvještavanja: od " & FormatDateTime(OdDatuma, DateFormat.ShortDate) & " do " & FormatDateTime(DoDatuma, DateFormat.ShortDate) & " godine"
 
@@ -90,7 +94,7 @@ Public Class BudgetObrazac1316Report
                 lblTitle.Text = "FINANSIJSKI PLAN PRIHODA FEDERALNOG FONDA SOLIDARNOSTI ZA " & Year(DoDatuma) + 1 & "."
                 lblObrazac.Text = "Obrazac 15"
             Case "R16"
-                lblTitle.Text = "FINANSIJSKI PLAN RAHODA FEDERALNOG FONDA SOLIDARNOSTI ZA " & Year(DoDatuma) + 1 & "."
+                lblTitle.Text = "FINANSIJSKI PLAN RASHODA FEDERALNOG FONDA SOLIDARNOSTI ZA " & Year(DoDatuma) + 1 & "."
                 lblObrazac.Text = "Obrazac 16"
         End Select
 
@@ -138,19 +142,25 @@ Public Class BudgetObrazac1316Report
     ''' </summary>
     Private Sub fldRBR_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles fldRBR.BeforePrint
         Try
-            ' A conversion error jumps to the empty Catch. The fields after it, including the
-            ' fonts, then keep their values from the previous row.
+            ' A conversion error jumps to that field's empty Catch and leaves only that field
+            ' unformatted; the other fields and the fonts are still set.
             If fldPlan.Text = 0 Then
                 fldPlan.Text = " - "
             ElseIf CDec(fldPlan.Text) < 0 Then
                 fldPlan.Text = "(" & FormatNumber(-CDec(fldPlan.Text), 0) & ")"
             End If
+        Catch ex As Exception
+        End Try
+        Try
 
             If fldIzvrsenje.Text = 0 Then
                 fldIzvrsenje.Text = " - "
             ElseIf CDec(fldIzvrsenje.Text) < 0 Then
                 fldIzvrsenje.Text = "(" & FormatNumber(-CDec(fldIzvrsenje.Text), 0) & ")"
             End If
+        Catch ex As Exception
+        End Try
+        Try
 
 
 
@@ -159,12 +169,18 @@ Public Class BudgetObrazac1316Report
             ElseIf CDec(fldPlan2.Text) < 0 Then
                 fldPlan2.Text = "(" & FormatNumber(-CDec(fldPlan2.Text), 0) & ")"
             End If
+        Catch ex As Exception
+        End Try
+        Try
 
             If fldIndeks.Text = 0 Then
                 fldIndeks.Text = " - "
             ElseIf CDec(fldIndeks.Text) < 0 Then
                 fldIndeks.Text = "(" & FormatNumber(-CDec(fldIndeks.Text), 0) & ")"
             End If
+        Catch ex As Exception
+        End Try
+        Try
 
             ' Both branches set the font because the same controls print every row; without the
             ' Regular branch, bold would carry over to later rows.
