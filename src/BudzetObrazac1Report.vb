@@ -50,6 +50,7 @@ Public Class BudzetObrazac1Report
         Catch ex As Exception
             ' The full exception text, including the stack trace, becomes the report title.
             Err = ex.ToString
+            ws.Abort()
         End Try
 
         ' A non-empty Err, from the service or from an exception, is shown in place of the title.
@@ -69,18 +70,19 @@ Public Class BudzetObrazac1Report
             ' to be copied before it is added.
             DS_Reports1.Tables.Add(Ds.Tables(0).Copy)
 
-            ' Tables(1) must have at least one row with the POM_* columns. A missing row, missing
-            ' column or DBNull value throws here, outside the Try.
-            lblNadleznoMinistrastvo.Text = Ds.Tables(1).Rows(0)("POM_VECINSKIVLASNIK")
+            ' Tables(1) should have one row with the POM_* columns. A missing column throws here,
+            ' outside the Try. A missing row or DBNull value leaves the label empty.
+            Dim Definicija As DataRow = If(Ds.Tables(1).Rows.Count > 0, Ds.Tables(1).Rows(0), Ds.Tables(1).NewRow)
+            lblNadleznoMinistrastvo.Text = NullToPrazno(Definicija("POM_VECINSKIVLASNIK"))
             lblPotrosackaJedinica.Text = GetFirma.FirmaIme
             lblOpcina.Text = GetFirma.GradIme
-            lblDjelatnost.Text = Ds.Tables(1).Rows(0)("POM_DJELATNOST")
+            lblDjelatnost.Text = NullToPrazno(Definicija("POM_DJELATNOST"))
             lblIdentifikacijski.Text = Kockice(GetFirma.JIB)
             lblOperativni.Text = Kockice(GetFirma.PIB)
             lblSifDjelatnosti.Text = Kockice(GetFirma.Statistika)
-            lblFond.Text = Ds.Tables(1).Rows(0)("POM_RACUNOVODJA")
-            lblOrganizacijski.Text = Ds.Tables(1).Rows(0)("POM_RACUNOVODJAADRESA")
-            lblFunkcionalni.Text = Ds.Tables(1).Rows(0)("POM_RACUNOVODJADOZVOLA")
+            lblFond.Text = NullToPrazno(Definicija("POM_RACUNOVODJA"))
+            lblOrganizacijski.Text = NullToPrazno(Definicija("POM_RACUNOVODJAADRESA"))
+            lblFunkcionalni.Text = NullToPrazno(Definicija("POM_RACUNOVODJADOZVOLA"))
 
             ' FormatDateTime with ShortDate follows the current culture's date pattern.
             lblPeriod.Text = "Period izvještavanja: od " & FormatDateTime(OdDatuma, DateFormat.ShortDate) & " do " & FormatDateTime(DoDatuma, DateFormat.ShortDate) & " godine"
@@ -1174,34 +1176,33 @@ Public Class BudzetObrazac1Report
     ''' </summary>
     Private Sub fldRBR_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles fldRBR.BeforePrint
         Try
-            ' The Text is compared with the number 0 by late-bound conversion. Non-numeric text
-            ' throws here, and the empty Catch then skips every later field and the font change
-            ' for this row.
-            If fldTek.Text = 0 Then
+            ' The Text is compared with the number 0 by late-bound conversion. Non-numeric text,
+            ' such as the empty text of a null amount, is skipped and left as it is.
+            If IsNumeric(fldTek.Text) AndAlso fldTek.Text = 0 Then
                 fldTek.Text = " - "
-            ElseIf CDec(fldTek.Text) < 0 Then
+            ElseIf IsNumeric(fldTek.Text) AndAlso CDec(fldTek.Text) < 0 Then
                 ' FormatNumber with 0 decimals re-applies the current culture's grouping after the
                 ' sign is dropped. CDec reads the text back in that same culture.
                 fldTek.Text = "(" & FormatNumber(-CDec(fldTek.Text), 0) & ")"
             End If
-            If fldPre.Text = 0 Then
+            If IsNumeric(fldPre.Text) AndAlso fldPre.Text = 0 Then
                 fldPre.Text = " - "
-            ElseIf CDec(fldPre.Text) < 0 Then
+            ElseIf IsNumeric(fldPre.Text) AndAlso CDec(fldPre.Text) < 0 Then
                 fldPre.Text = "(" & FormatNumber(-CDec(fldPre.Text), 0) & ")"
             End If
-            If fldBUDZET.Text = 0 Then
+            If IsNumeric(fldBUDZET.Text) AndAlso fldBUDZET.Text = 0 Then
                 fldBUDZET.Text = " - "
-            ElseIf CDec(fldBUDZET.Text) < 0 Then
+            ElseIf IsNumeric(fldBUDZET.Text) AndAlso CDec(fldBUDZET.Text) < 0 Then
                 fldBUDZET.Text = "(" & FormatNumber(-CDec(fldBUDZET.Text), 0) & ")"
             End If
-            If fldINDEKS1.Text = 0 Then
+            If IsNumeric(fldINDEKS1.Text) AndAlso fldINDEKS1.Text = 0 Then
                 fldINDEKS1.Text = " - "
-            ElseIf CDec(fldINDEKS1.Text) < 0 Then
+            ElseIf IsNumeric(fldINDEKS1.Text) AndAlso CDec(fldINDEKS1.Text) < 0 Then
                 fldINDEKS1.Text = "(" & FormatNumber(-CDec(fldINDEKS1.Text), 0) & ")"
             End If
-            If fldINDEKS2.Text = 0 Then
+            If IsNumeric(fldINDEKS2.Text) AndAlso fldINDEKS2.Text = 0 Then
                 fldINDEKS2.Text = " - "
-            ElseIf CDec(fldINDEKS2.Text) < 0 Then
+            ElseIf IsNumeric(fldINDEKS2.Text) AndAlso CDec(fldINDEKS2.Text) < 0 Then
                 fldINDEKS2.Text = "(" & FormatNumber(-CDec(fldINDEKS2.Text), 0) & ")"
             End If
 
