@@ -28,6 +28,7 @@ Public Class BudzetObrazac7Report
 
         Catch ex As Exception
             Err = ex.ToString
+            srv.Abort()
         End Try
 
         ' On an error the title shows the error text and the header keeps its placeholders.
@@ -38,7 +39,7 @@ Public Class BudzetObrazac7Report
         End If
 
         ' The bindings and DataMember expect the name "DTBudzetasi07". Tables(1) holds the header
-        ' fields and needs at least one row.
+        ' fields; without a row, or where a field is null, the label stays empty.
         DT_Report.Tables(0).TableName = "DTBudzetasi07"
         DT_Report.Tables(1).TableName = "Definicija"
 
@@ -47,18 +48,19 @@ Public Class BudzetObrazac7Report
         ' A copy is added because a DataTable can belong to only one DataSet.
         DS_Reports1.Tables.Add(DT_Report.Tables(0).Copy)
 
-        lblNadleznoMinistrastvo.Text = DT_Report.Tables(1).Rows(0).Item("POM_VECINSKIVLASNIK")
+        Dim Definicija As DataRow = If(DT_Report.Tables(1).Rows.Count > 0, DT_Report.Tables(1).Rows(0), DT_Report.Tables(1).NewRow)
+        lblNadleznoMinistrastvo.Text = NullToPrazno(Definicija("POM_VECINSKIVLASNIK"))
         lblPotrosackaJedinica.Text = GetFirma.FirmaIme
         lblOpcina.Text = GetFirma.GradIme
-        lblDjelatnost.Text = DT_Report.Tables(1).Rows(0).Item("POM_DJELATNOST")
+        lblDjelatnost.Text = NullToPrazno(Definicija("POM_DJELATNOST"))
 
         lblIdentifikacijski.Text = Kockice(GetFirma.JIB)
         lblOperativni.Text = Kockice(GetFirma.PIB)
         lblSifDjelatnosti.Text = Kockice(GetFirma.Statistika)
 
-        lblFond.Text = DT_Report.Tables(1).Rows(0).Item("POM_RACUNOVODJA")
-        lblOrganizacijski.Text = DT_Report.Tables(1).Rows(0).Item("POM_RACUNOVODJAADRESA")
-        lblFunkcionalni.Text = DT_Report.Tables(1).Rows(0).Item("POM_RACUNOVODJADOZVOLA")
+        lblFond.Text = NullToPrazno(Definicija("POM_RACUNOVODJA"))
+        lblOrganizacijski.Text = NullToPrazno(Definicija("POM_RACUNOVODJAADRESA"))
+        lblFunkcionalni.Text = NullToPrazno(Definicija("POM_RACUNOVODJADOZVOLA"))
 
         lblPeriod.Text = "Period izvještavanja: od " + FormatDateTime(OdDatuma, DateFormat.ShortDate) + " do " + FormatDateTime(DoDatuma, DateFormat.ShortDate) + " godine"
 
@@ -76,7 +78,7 @@ Public Class BudzetObrazac7Report
             ' The bound text has already been through the "{0:n0}" format, so each value is
             ' converted back from text here. Zero prints as " - " and a negative prints in
             ' brackets without a sign, e.g. -1234 becomes "(1,234)". If a value does not convert,
-            ' the empty Catch leaves the rest of the row as bound.
+            ' the empty Catch leaves the remaining values as bound.
             If fldPoc.Text = 0 Then
                 fldPoc.Text = " - "
             ElseIf CDec(fldPoc.Text) < 0 Then
@@ -96,6 +98,10 @@ Public Class BudzetObrazac7Report
             ElseIf CDec(fldPromjene.Text) < 0 Then
                 fldPromjene.Text = "(" + FormatNumber(-CDec(fldPromjene.Text), 0) + ")"
             End If
+        Catch ex As Exception
+        End Try
+
+        Try
 
 
             ' The detail controls are reused for every row, so the regular font must be set again
