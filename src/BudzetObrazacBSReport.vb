@@ -35,6 +35,7 @@ Public Class BudzetObrazacBSReport
 
             Cloud.Close()
         Catch ex As Exception
+            Cloud.Abort()
             Greska = ex.ToString
         End Try
         'poruka o gresci
@@ -44,7 +45,8 @@ Public Class BudzetObrazacBSReport
             lblTitle.Text = Greska
         Else
             ' The detail bindings use "DTBudzetasiBS.<column>", so table 0 must carry this name.
-            ' Table 1 holds the header data and needs at least one row.
+            ' Table 1 holds the header data; without a row, or where a field is null, the label stays
+            ' empty.
             ds.Tables(0).TableName = "DTBudzetasiBS"
             ds.Tables(1).TableName = "Definicija"
             ' Clear first, because adding a second table with the same name would throw.
@@ -52,15 +54,16 @@ Public Class BudzetObrazacBSReport
             ' A DataTable can belong to only one DataSet, so a copy is added.
             DS_Reports1.Tables.Add(ds.Tables(0).Copy)
 
-            lblNadleznoMinistrastvo.Text = ds.Tables(1).Rows(0).Item("POM_VECINSKIVLASNIK")
+            Dim Definicija As DataRow = If(ds.Tables(1).Rows.Count > 0, ds.Tables(1).Rows(0), ds.Tables(1).NewRow)
+            lblNadleznoMinistrastvo.Text = NullToPrazno(Definicija("POM_VECINSKIVLASNIK"))
             lblPotrosackaJedinica.Text = GetFirma.FirmaIme
             lblOpcina.Text = GetFirma.GradIme
             lblIdentifikacijski.Text = Kockice(GetFirma.JIB)
             lblOperativni.Text = Kockice(GetFirma.PIB)
             lblSifDjelatnosti.Text = Kockice(GetFirma.Statistika)
-            lblFond.Text = ds.Tables(1).Rows(0).Item("POM_RACUNOVODJA")
-            lblOrganizacijski.Text = ds.Tables(1).Rows(0).Item("POM_RACUNOVODJAADRESA")
-            lblFunkcionalni.Text = ds.Tables(1).Rows(0).Item("POM_RACUNOVODJADOZVOLA")
+            lblFond.Text = NullToPrazno(Definicija("POM_RACUNOVODJA"))
+            lblOrganizacijski.Text = NullToPrazno(Definicija("POM_RACUNOVODJAADRESA"))
+            lblFunkcionalni.Text = NullToPrazno(Definicija("POM_RACUNOVODJADOZVOLA"))
             lblPeriod.Text = "na dan " & FormatDateTime(DoDatuma, DateFormat.ShortDate) & ". godine"
 
             Select Case Obrazac
@@ -80,7 +83,7 @@ Public Class BudzetObrazacBSReport
 
     ''' <summary>
     ''' Rewrites every amount cell in the row. A non-numeric amount throws, and the empty Catch then
-    ''' skips the rest of that row's formatting.
+    ''' skips the remaining amount cells of that row; the fonts are still set.
     ''' </summary>
     Private Sub fldRBR_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles fldRBR.BeforePrint
         Try
@@ -100,6 +103,10 @@ Public Class BudzetObrazacBSReport
             ElseIf CDec(fldPosto.Text) < 0 Then
                 fldPosto.Text = "(" & FormatNumber(-CDec(fldPosto.Text), 0) & ")"
             End If
+        Catch ex As Exception
+
+        End Try
+        Try
             ' BOLDE sits in a hidden white column, and "1" marks a bold row. Both branches set the
             ' fonts because the same labels print every row, so bold would otherwise carry over to
             ' later rows.
