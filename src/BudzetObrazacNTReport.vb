@@ -23,6 +23,7 @@ Public Class BudzetObrazacNTReport
             CB.Close()
         Catch ex As Exception
             strErrMsg = ex.ToString
+            CB.Abort()
         End Try
 
         ' An error replaces the title and skips filling the header, which keeps its placeholder
@@ -34,7 +35,7 @@ Public Class BudzetObrazacNTReport
 
 
         ' The bindings and DataMember expect this name; table 1 is the header definition, and only
-        ' its first row is read.
+        ' its first row is read. Without a row, or where a field is null, the label stays empty.
         DS.Tables(0).TableName = "DTBudzetasiNT"
         DS.Tables(1).TableName = "Definicija"
 
@@ -44,18 +45,18 @@ Public Class BudzetObrazacNTReport
 
 
         'Uzimam podatke iz definicije
+        Dim Definicija As DataRow = If(DS.Tables(1).Rows.Count > 0, DS.Tables(1).Rows(0), DS.Tables(1).NewRow)
 
-
-        Me.lblNadleznoMinistrastvo.Text = CStr(DS.Tables(1).Rows(0).Item("POM_VECINSKIVLASNIK"))
+        Me.lblNadleznoMinistrastvo.Text = NullToPrazno(Definicija("POM_VECINSKIVLASNIK"))
         Me.lblPotrosackaJedinica.Text = GetFirma.FirmaIme
         Me.lblOpcina.Text = GetFirma.GradIme
-        Me.lblDjelatnost.Text = CStr(DS.Tables(1).Rows(0).Item("POM_DJELATNOST"))
+        Me.lblDjelatnost.Text = NullToPrazno(Definicija("POM_DJELATNOST"))
         Me.lblIdentifikacijski.Text = Kockice(GetFirma.JIB)
         Me.lblOperativni.Text = Kockice(GetFirma.PIB)
         Me.lblSifDjelatnosti.Text = Kockice(GetFirma.Statistika)
-        Me.lblFond.Text = CStr(DS.Tables(1).Rows(0).Item("POM_RACUNOVODJA"))
-        Me.lblOrganizacijski.Text = CStr(DS.Tables(1).Rows(0).Item("POM_RACUNOVODJAADRESA"))
-        Me.lblFunkcionalni.Text = CStr(DS.Tables(1).Rows(0).Item("POM_RACUNOVODJADOZVOLA"))
+        Me.lblFond.Text = NullToPrazno(Definicija("POM_RACUNOVODJA"))
+        Me.lblOrganizacijski.Text = NullToPrazno(Definicija("POM_RACUNOVODJAADRESA"))
+        Me.lblFunkcionalni.Text = NullToPrazno(Definicija("POM_RACUNOVODJADOZVOLA"))
 
         Me.lblPeriod.Text = "Period izvještavanja: od " & FormatDateTime(OdDatuma, DateFormat.ShortDate) & " do " & FormatDateTime(DoDatuma, DateFormat.ShortDate) & " godine"
         Select Case (Obrazac)
@@ -71,8 +72,8 @@ Public Class BudzetObrazacNTReport
     ''' each branch must reset every font, or the previous row's style carries over.
     ''' </summary>
     Private Sub fldRBR_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles fldRBR.BeforePrint
-        ' A failed parse also skips the font step and leaves the prior row's fonts; errors are
-        ' ignored so printing goes on.
+        ' A failed parse leaves the amount as bound; the fonts are still set. Errors are ignored so
+        ' printing goes on.
         Try
 
             'NULA UMJESTO PRAZNOG POLJA ILI ZAGRADA ZA NEGATIVNE IZNOSE 
@@ -83,6 +84,9 @@ Public Class BudzetObrazacNTReport
                 ' e.g. "-1,235" prints as "(1,235)".
                 fldIznos.Text = "(" & FormatNumber(-CDec(fldIznos.Text), 0) & ")"
             End If
+        Catch ex As Exception
+        End Try
+        Try
 
             ' Comes from BOLDE, which is printed in white so it never shows.
             If fldBolde.Text = "1" Then
