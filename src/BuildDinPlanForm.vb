@@ -38,9 +38,11 @@ Public Class BuildDinPlanForm
 
             If Not String.IsNullOrWhiteSpace(sMsg) Then WarningMessage(sMsg)
         Catch ex As System.Net.WebException
+            cloudServiceClient.Abort()
             GlobalServiceMessage("BuildDinPlanForm-PopulateSC", ex.ToString)
             Exit Sub
         Catch ex As Exception
+            cloudServiceClient.Abort()
             WarningMessage(sMsg & " " & ex.ToString)
             Exit Sub
         End Try
