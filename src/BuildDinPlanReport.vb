@@ -41,9 +41,11 @@ Public Class BuildDinPlanReport
                 WarningMessage(SQLError)
             End If
         Catch ex As System.Net.WebException
+            CloudBuild.Abort()
             GlobalServiceMessage("BuildDinPlanReport", ex.ToString)
             Exit Sub
         Catch ex As Exception
+            CloudBuild.Abort()
             WarningMessage(SQLError & " " & ex.ToString)
             Exit Sub
         End Try
