@@ -103,6 +103,8 @@ Public Class BuildImportExcelForm
         dap.Fill(dtSheet1)
         dap.Dispose()
         cmd.Dispose()
+        con.Close()
+        con.Dispose()
 
         Dim intBrojRedova As Integer = 0
         Dim intBrojKolona As Integer = 0
@@ -160,8 +162,10 @@ Public Class BuildImportExcelForm
         cboKol.Properties.ValueMember = "Polje"
 
         ' The default mapping leaves cboRBR on strNePostoji and puts the first three sheet columns
-        ' on description, unit and quantity. With two sheet columns dtPolja has three rows, so
-        ' Rows(3) throws and cboKol stays unset.
+        ' on description, unit and quantity. A combo with no sheet column left for it stays on
+        ' strNePostoji.
+        cboJM.EditValue = strNePostoji
+        cboKol.EditValue = strNePostoji
         Try
             cboRBR.EditValue = dtPolja.Rows(0).Item("Polje")
             cboOpis.EditValue = dtPolja.Rows(1).Item("Polje")
@@ -220,7 +224,8 @@ Public Class BuildImportExcelForm
                     intStavkaID = .Snimi(True, strKomentar)
                     .P01StavkaID = intStavkaID
                 Catch ex As Exception
-
+                    MsgBox(ex.Message)
+                    Exit Sub
                 Finally
                     bStavka.Dispose()
                 End Try
