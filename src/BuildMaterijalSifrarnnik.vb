@@ -212,7 +212,7 @@ Public Class BuildMaterijalSifrarnnik
         ' Ovdje treba Row Index iz Griida
         If Me.btnIzmjeni.Enabled Then
             Dim tmpMaterijalID As String = NullToPrazno(Me.GView.GetRowCellValue(Me.GView.FocusedRowHandle, col_MaterijalID))
-            If tmpMaterijalID = "" Then Exit Sub
+            If tmpMaterijalID = "" Or Me.GView.FocusedRowHandle < 0 Then Exit Sub
 
             Call ClearFields()
             Call LockBasicWindow(True) ' Zakljucavamo osnovni prozor
@@ -299,10 +299,12 @@ Public Class BuildMaterijalSifrarnnik
                 Call WarningMessage(Opis)
             End If
         Catch myEx As Net.WebException
+            myCloudM.Abort()
             Call GlobalServiceMessage("BuildMaterijalSifrarnik-PopulateGrid", myEx.ToString)
             ' If the call fails, the grid is not bound and the buttons keep their current state.
             Exit Sub
         Catch ex As Exception
+            myCloudM.Abort()
             Call WarningMessage(Opis & " " & ex.ToString)
             Exit Sub
         End Try
@@ -353,9 +355,11 @@ Public Class BuildMaterijalSifrarnnik
                     Exit Sub
                 End If
             Catch myEx As Net.WebException
+                myCloudM.Abort()
                 Call GlobalServiceMessage("BuildMaterijalSifrarnik-Brisi", myEx.ToString)
                 Exit Sub
             Catch ex As Exception
+                myCloudM.Abort()
                 Call WarningMessage(Opis & " " & ex.ToString)
                 Exit Sub
             End Try
@@ -435,14 +439,20 @@ Public Class BuildMaterijalSifrarnnik
         Try
             ' isNew tells the service whether to insert or update.
             tmpRezultat = myCloudM.Materijal_Snimi(gFirmaGUID, Me.isNew, Drow_DS(NewRow, True))
+            myCloudM.Close()
             If String.IsNullOrWhiteSpace(tmpRezultat) = False Then
                 Call WarningMessage(tmpRezultat)
+                If Not Me.isNew Then NewRow.RejectChanges()
                 Exit Sub
             End If
         Catch myEx As Net.WebException
+            myCloudM.Abort()
+            If Not Me.isNew Then NewRow.RejectChanges()
             Call GlobalServiceMessage("BuildMaterijalSifrarnik-Snimi", myEx.ToString)
             Exit Sub
         Catch ex As Exception
+            myCloudM.Abort()
+            If Not Me.isNew Then NewRow.RejectChanges()
             Call WarningMessage(Opis & " " & ex.ToString)
             Exit Sub
         End Try
