@@ -145,11 +145,15 @@ Partial Public Class BuildNormeForm
             End If
 
         Catch ex As WebException
+            client.Abort()
+            SetHourGlass(False)
             ' Transport failures go to the shared service message, tagged with the form and method
             ' name.
             GlobalServiceMessage("BuildNormeForm-PopulateGridVrsteRadova", ex.ToString)
             Exit Sub
         Catch ex As Exception
+            client.Abort()
+            SetHourGlass(False)
             WarningMessage(ErrString & " " & ex.ToString)
             Exit Sub
         End Try
@@ -195,9 +199,13 @@ Partial Public Class BuildNormeForm
             End If
 
         Catch ex As WebException
+            client.Abort()
+            SetHourGlass(False)
             GlobalServiceMessage("classBuildPonude-PopulateGridNorme", ex.ToString)
             Exit Sub
         Catch ex As Exception
+            client.Abort()
+            SetHourGlass(False)
             WarningMessage(ErrString & " " & ex.ToString)
             Exit Sub
         End Try
