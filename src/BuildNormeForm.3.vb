@@ -38,9 +38,13 @@ Partial Public Class BuildNormeForm
             End If
 
         Catch ex1 As Net.WebException
+            Client.Abort()
+            SetHourGlass(False)
             GlobalServiceMessage("BuildNormeForm-PopulateGridRad", ex1.ToString)
             Exit Sub
         Catch ex2 As Exception
+            Client.Abort()
+            SetHourGlass(False)
             WarningMessage(sMsgError & " " & ex2.ToString)
             Exit Sub
         End Try
@@ -77,9 +81,13 @@ Partial Public Class BuildNormeForm
             End If
 
         Catch ex1 As Net.WebException
+            Client.Abort()
+            SetHourGlass(False)
             GlobalServiceMessage("BuildNormeForm-PopulateGridMaterijal", ex1.ToString)
             Exit Sub
         Catch ex2 As Exception
+            Client.Abort()
+            SetHourGlass(False)
             WarningMessage(sMsgError & " " & ex2.ToString)
             Exit Sub
         End Try
@@ -116,9 +124,13 @@ Partial Public Class BuildNormeForm
             End If
 
         Catch ex1 As Net.WebException
+            Client.Abort()
+            SetHourGlass(False)
             GlobalServiceMessage("BuildNormeForm-PopulateGridMasine", ex1.ToString)
             Exit Sub
         Catch ex2 As Exception
+            Client.Abort()
+            SetHourGlass(False)
             WarningMessage(sMsgError & " " & ex2.ToString)
             Exit Sub
         End Try
@@ -403,7 +415,7 @@ Partial Public Class BuildNormeForm
         ' The row handle is captured before the confirmation and is used to remove the row once
         ' the delete succeeds.
         MyRowIndex = Me.GVNorme.FocusedRowHandle
-        ShowYesNo(LR(2362, -1) & " " & Me.txtNormaSifra.Text, "", LR(21, -1), False)
+        ShowYesNo(LR(2362, -1) & " " & KupacID, "", LR(21, -1), False)
         ' A gYesNo of 0 means the user declined, and nothing is sent.
         If gYesNo = 0 Then Exit Sub
 
@@ -424,9 +436,11 @@ Partial Public Class BuildNormeForm
             End If
 
         Catch ex1 As Net.WebException
+            Client.Abort()
             GlobalServiceMessage("BuildNormeForm-BrisiNorma", ex1.ToString)
             Exit Sub
         Catch ex2 As Exception
+            Client.Abort()
             WarningMessage(sMsgError & " " & ex2.ToString)
             Exit Sub
         End Try
@@ -512,7 +526,7 @@ Partial Public Class BuildNormeForm
         DR("NOR_ID") = Me.txtNormaSifra.Text
         ' The type-of-work ID is taken from the first two characters of the norm code, so code
         ' 0304 is filed under type 03.
-        DR("NOR_VRSTARADAID") = Me.txtNormaSifra.Text.Substring(0, 2)
+        DR("NOR_VRSTARADAID") = Strings.Left(Me.txtNormaSifra.Text, 2)
         DR("NOR_OPIS") = Me.txtNormaOpis.Text
         DR("NOR_JM") = Me.txtNormaJM.Text
 
@@ -526,16 +540,19 @@ Partial Public Class BuildNormeForm
         Try
             ' IsNew tells the service whether to insert or update.
             sMsg = Client.Norme_Snimi(gFirmaGUID, IsNew, Drow_DS(DR, True))
+            Client.Close()
             ' Any non-empty reply is treated as a rejection, and the panel stays open for
-            ' correction.
-            If Not String.IsNullOrWhiteSpace(sMsg) Then
+            ' correction. A numeric reply is a message code, shown translated below.
+            If Not String.IsNullOrWhiteSpace(sMsg) AndAlso Not IsNumeric(sMsg) Then
                 WarningMessage(sMsg)
                 Exit Sub
             End If
         Catch ex1 As Net.WebException
+            Client.Abort()
             GlobalServiceMessage("BuildNormeForm-SnimiNorme", ex1.ToString)
             Exit Sub
         Catch ex2 As Exception
+            Client.Abort()
             WarningMessage(sMsgNo & " " & ex2.ToString)
             Exit Sub
         End Try
