@@ -390,4 +390,39 @@ Public Class JobsFU2Tests
         End Using
     End Sub
 
+    ' An advance invoice (number 000005, this year) reversed with last year's 31 December as the reversal's date: the
+    ' reversal takes the first number of last year's series, not the next one of this year's (000006).
+    <Fact>
+    Public Sub AdvanceInvoiceReversalIsNumberedInTheYearOfItsDate()
+        JobsKnjizenjeTests.Sifre()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim s = JobsKnjizenjeTests.Pokreni(Of FUFaktureForm)(f, f.rpFU, f.btnFaktureUsluga)
+            Klik(s.btnNovoZaglavlje)
+            s.txtBroj.Text = "000005"
+            s.ComboVrstaFakture.SelectedIndex = 1
+            s.txtKontoPar.Text = "2110" : JobsKnjizenjeTests.NapustiPolje(s.txtKontoPar)
+            s.txtKupac.Text = "K1" : JobsKnjizenjeTests.NapustiPolje(s.txtKupac)
+            s.txtObrJed.Text = "1" : JobsKnjizenjeTests.NapustiPolje(s.txtObrJed)
+            Klik(s.btnSnimiZag)
+            Assert.True(SacekajDok(Function() CInt(s.GVZag.GetFocusedRowCellValue(s.colID)) > 0))
+            Dim id = CInt(s.GVZag.GetFocusedRowCellValue(s.colID))
+            Klik(s.btnNovaStavka)
+            JobsKnjizenjeTests.Unesi(s.txtSifra, "U1")
+            s.ceKolicina.EditValue = 2D
+            JobsKnjizenjeTests.NapustiPolje(s.ceKolicina)
+            Klik(s.btnSnimiSta)
+            Assert.True(SacekajDok(Function() classRMSta.PopulateGridStaFakt(id).Rows.Count = 1))
+            s.Close()
+
+            Dim a = JobsKnjizenjeTests.Pokreni(Of ALServisStornoAvansneFakture)(f, f.rpFU, f.btnFUServisStronoAvansneFakture)
+            a.deDatum.EditValue = New Date(Now.Year - 1, 12, 31)
+            a.GView.SelectRow(0)
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(a.btnKreiraj)))
+            Dim p = JobsKnjizenjeTests.Pokreni(Of ALAvansneFakturePovezivanje)(f, f.rpFU, f.btnFUAvansneStornoAvansne)
+            Assert.Equal("000001", CStr(p.GVStornePovezane.GetRowCellValue(0, "RMZ_DOK")))
+            p.Close()
+        End Using
+    End Sub
+
 End Class
