@@ -371,4 +371,29 @@ Public Class ScreensATests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub BudgetIzvrsenjeReportHeadsEachGroupWithItsOwnSubtotal()
+        Dim dt = Tabela("DTBudzet", "GRUPA,KONTO,NAZIV")
+        For Each k In {"BUDZET_T", "BUDZET_K", "REZERVACIJA_T", "REZERVACIJA_K", "IZVRSENJE_T", "IZVRSENJE_K", "RASPOLOZIVO_T", "RASPOLOZIVO_K", "RAZLIKA_T", "RAZLIKA_K"}
+            dt.Columns.Add(k, GetType(Decimal))
+        Next
+        dt.Rows.Add("A", "6111", "Plate", 100, 0, 0, 0, 0, 0, 0, 0, 0, 0)
+        dt.Rows.Add("A", "6112", "Naknade", 200, 0, 0, 0, 0, 0, 0, 0, 0, 0)
+        dt.Rows.Add("B", "6131", "Materijal", 400, 0, 0, 0, 0, 0, 0, 0, 0, 0)
+        dt.Rows.Add("B", "6132", "Usluge", 500, 0, 0, 0, 0, 0, 0, 0, 0, 0)
+        Seed("BudgetIzvrsenjeReport", dt)
+        Start()
+        Using r As New BudgetIzvrsenjeReport(New Date(2026, 1, 1), New Date(2026, 12, 31), False, "", "", False, False)
+            r.CreateDocument()
+            Dim fajl = Path.Combine(folder, "budzet")
+            r.PrintingSystem.ExportOptions.PrintPreview.ShowOptionsBeforeExport = False
+            r.PrintingSystem.ExportOptions.PrintPreview.DefaultFileName = fajl
+            r.PrintingSystem.ExecCommand(DevExpress.XtraPrinting.PrintingSystemCommand.ExportPdf)
+            Using pdf = UglyToad.PdfPig.PdfDocument.Open(fajl & ".pdf")
+                ' group B's header: 400 + 500, not the 1,200 of the whole report so far
+                Assert.Contains(FormatNumber(900, 2), String.Join(" ", pdf.GetPages().Select(Function(s) s.Text)))
+            End Using
+        End Using
+    End Sub
+
 End Class
