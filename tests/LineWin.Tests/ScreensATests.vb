@@ -396,4 +396,21 @@ Public Class ScreensATests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub BudzetObrazac1ReportLeavesAnEmptyHeaderFieldBlank()
+        Dim porodica As String = Nothing
+        CloudServer.Store.Razlozi("Budzet_Report_Obrazac1", porodica)
+        Dim ds As New DataSet(porodica)
+        ds.Tables.Add(Tabela("Obrazac1", "RBR,POZICIJA,TEK,PRE,BUDZET,INDEKS1,INDEKS2,BOLDE", {"1", "Prihodi", "100", "90", "120", "111", "83", "1"}))
+        ' a budget user that has no ministry entered
+        ds.Tables.Add(Tabela("Definicija", "POM_VECINSKIVLASNIK,POM_DJELATNOST,POM_RACUNOVODJA,POM_RACUNOVODJAADRESA,POM_RACUNOVODJADOZVOLA", {DBNull.Value, "Obrazovanje", "R. Racunovodja", "Glavna 1", "D-12"}))
+        ds.WriteXml(Path.Combine(folder, porodica & ".xml"), XmlWriteMode.WriteSchema)
+        Start()
+        Using r As New BudzetObrazac1Report("1", New Date(2026, 1, 1), New Date(2026, 12, 31))
+            Assert.Equal(1, Redovi(r.DataSource.Tables("DTBudzetasi01")))
+            Assert.Equal("", r.lblNadleznoMinistrastvo.Text)
+            Assert.Equal("Obrazovanje", r.lblDjelatnost.Text)
+        End Using
+    End Sub
+
 End Class
