@@ -525,4 +525,27 @@ Public Class JobsHotelTests
         End Using
     End Sub
 
+    ' A stay opened from the list shows its guest's balance at once: two drinks (7) on Ana's stay, no click on "Saldo".
+    <Fact>
+    Public Sub StayOpenedShowsItsGuestsBalanceWithoutAClick()
+        Using f = Glavna()
+            Hotel(f)
+            TipoviKategorije(f)
+            SobeHotela(f)
+            Dim ids = Boravci(f, {"G1"})
+            Dim x As ExtraSingle = Otvori(Of ExtraSingle)(f, f.rpHOTEL, f.hotExtraPrint)
+            x.txtBoravak.Text = ids(0).ToString()
+            Napusti(x.txtBoravak)
+            x.txtUsluga.Text = "M1"
+            x.seKol.EditValue = 2
+            Assert.Equal(0, ZatvoriPoruke(Sub() Napusti(x.txtUsluga)))
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(x.btnSnimiNastavi)))
+            x.Close()
+            Dim v As New PosjeteSingleWin With {.MdiParent = f, .MyVrstaPoziva = PosjetaVrstaPoziva.View, .MyID = ids(0)}
+            Assert.Equal(0, ZatvoriPoruke(Sub() v.Show()))
+            Assert.Equal(7D, CDec(v.txtInfo.Text))
+            v.Close()
+        End Using
+    End Sub
+
 End Class
