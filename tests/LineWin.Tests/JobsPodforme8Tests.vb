@@ -415,4 +415,34 @@ Public Class JobsPodforme8Tests
         End Using
     End Sub
 
+    ' The daily control's editor is modeless: an expiry saved after the focus moved to another line goes to the line
+    ' that was opened (A2), not to the one focused now (A1).
+    <Fact>
+    Public Sub FefoDailyControlPutsTheExpiryOnTheOpenedLineAfterTheFocusMoved()
+        Dim staro = GL_PRO
+        GL_PRO = 1
+        Try
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim k = KnjigaSFakturom(f)
+                Klik(k.cmdDnevnaKontrola)
+                Dim d = Application.OpenForms.OfType(Of DnevnaKontrolaRokova)().Single()
+                Dim a1 = d.GVFAZ.LocateByValue(0, d.colRMS_SIFRA, "A1")
+                Dim a2 = d.GVFAZ.LocateByValue(0, d.colRMS_SIFRA, "A2")
+                d.GVFAZ.FocusedRowHandle = a2
+                Klik(d.cmdModify)
+                Dim s = Application.OpenForms.OfType(Of KnjigaRokovaSingle)().Single()
+                d.GVFAZ.FocusedRowHandle = a1
+                s.dtRok.EditValue = Today.AddDays(40)
+                Klik(s.btnSnimi)
+                Assert.Equal(Today.AddDays(40), Rok(d.GVFAZ.GetRowCellValue(a2, d.colRMS_ROK)).Value)
+                Assert.False(Rok(d.GVFAZ.GetRowCellValue(a1, d.colRMS_ROK)).HasValue)
+                d.Close()
+                k.Close()
+            End Using
+        Finally
+            GL_PRO = staro
+        End Try
+    End Sub
+
 End Class
