@@ -337,4 +337,34 @@ Public Class JobsVirmaniTests
         End Using
     End Sub
 
+    ' The payroll orders' period (VirmaniPlateForm): the March 2026 payroll's row gives 1 to 31 March 2026 also where the
+    ' short date puts the month first (en-US).
+    <Fact>
+    Public Sub OrdersFromAPayrollTakeTheWholeMonthAlsoInAMonthFirstCulture()
+        Using f As New MainForm
+            GetType(JobsPlate2Tests).GetMethod("RadniciIOsnovica", BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, {f})
+            Dim o = JobsFUPlaTests.Pokreni(Of ObracunPlataForm)(f, f.rpPLACE, f.btnPlateObracun)
+            Klik(o.btnNovoZaglavlje)
+            o.txtPLZ_GODINA.Text = "2026"
+            o.lookupPLZ_MJESEC.EditValue = 803S
+            o.cePLZ_OSNOV.EditValue = 500D
+            o.cboVrstaIsplate.SelectedIndex = 0
+            Klik(o.btnSnimiZaglavlje)
+            o.Close()
+            Dim v = JobsFUPlaTests.Pokreni(Of VirmaniForm)(f, f.rpALATI, f.ALVirmani)
+            v.comboOpcije.SelectedIndex = 3
+            Dim d = f.MdiChildren.OfType(Of VirmaniPlateForm)().Single()
+            Dim kultura = Threading.Thread.CurrentThread.CurrentCulture
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+            Try
+                GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(d, New Object() {EventArgs.Empty})
+            Finally
+                Threading.Thread.CurrentThread.CurrentCulture = kultura
+            End Try
+            Assert.Equal({New Date(2026, 3, 1), New Date(2026, 3, 31)}, {CDate(d.deOdDatuma.EditValue), CDate(d.deDoDatuma.EditValue)})
+            d.Close()
+            v.Close()
+        End Using
+    End Sub
+
 End Class
