@@ -367,4 +367,36 @@ Public Class JobsVirmaniTests
         End Using
     End Sub
 
+    ' The Epson print of a ticked order (VirmaniForm "Print (Epson Grafotisak)") to the port the settings name: each digit
+    ' of the payer's account follows ESC "$" and its position as two bytes, low first (1/60 inch): 108 for the first
+    ' digit, 136 for the fourth.
+    <Fact>
+    Public Sub EpsonPrintPlacesEachAccountDigitByTwoPositionBytes()
+        Dim port = Path.Combine(Path.GetTempPath(), "epson_" & Guid.NewGuid().ToString("N") & ".prn")
+        Using k = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\lorneTra\BelneRio")
+            k.SetValue("VirmaniDOS_Port", port)
+        End Using
+        Try
+            Using f = Glavna()
+                Dim v = Otvori(Of VirmaniForm)(f, f.rpALATI, f.ALVirmani)
+                Klik(v.btnNovi)
+                v.txtVI_UPLATIO.Text = "Demo d.o.o."
+                v.txtVI_SVRHA.Text = "Racun 12/26"
+                v.txtVI_PRIM.Text = "Alfa d.o.o."
+                v.txtVI_RAC1.Text = "1990000000000099"
+                v.txtVI_RAC2.Text = "1610000000000011"
+                v.ceVI_KM.EditValue = 125.5D
+                Klik(v.btnIzmjeni)
+                Oznake(v).SelectRow(0, True)
+                GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(v.btnPrintajEpson, New Object() {Nothing})
+                Dim tekst = Text.Encoding.GetEncoding(28591).GetString(File.ReadAllBytes(port))
+                Assert.Contains(ChrW(27) & "$" & ChrW(108) & ChrW(0) & "1" & ChrW(27) & "$" & ChrW(117) & ChrW(0) & "9", tekst)
+                Assert.Contains(ChrW(27) & "$" & ChrW(136) & ChrW(0) & "0", tekst)
+                Klik(v.btnIzlaz)
+            End Using
+        Finally
+            File.Delete(port)
+        End Try
+    End Sub
+
 End Class
