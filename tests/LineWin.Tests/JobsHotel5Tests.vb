@@ -372,4 +372,25 @@ Public Class JobsHotel5Tests
         End Using
     End Sub
 
+    ' The hotel's resources with overbooking, then a later end date (ResourcesForm, cboDoDat): the overbooking view stays,
+    ' room 101 still overbooked by one today.
+    <Fact>
+    Public Sub HotelResourcesOverbookingStaysWhenTheEndDateChanges()
+        Pokreni(JobsHotelTests.Skladista())
+        Using f = JobsHotelTests.Glavna()
+            JobsHotelTests.Hotel(f)
+            JobsHotelTests.TipoviKategorije(f)
+            JobsHotelTests.SobeHotela(f)
+            JobsHotelTests.Boravci(f, {"G1"})
+            JobsHotelTests.Boravci(f, {"G2"})
+            Dim r = Otvori(Of ResourcesForm)(f, f.rpHOTEL, f.hotResources)
+            Dim zbir = Function(uslov As Func(Of DataRow, Boolean)) CType(r.PG.DataSource, DataTable).Rows.Cast(Of DataRow)().Where(uslov).Sum(Function(x) CInt(x("Brojac")))
+            r.ceSobe.Checked = True
+            r.ceOverBooking.Checked = True
+            r.cboDoDat.EditValue = CDate(r.cboDoDat.EditValue).AddDays(1)
+            Assert.Equal(-1, zbir(Function(x) CDate(x("Datum")).Date = Today AndAlso CStr(x("Broj")) = "101"))
+            r.Close()
+        End Using
+    End Sub
+
 End Class
