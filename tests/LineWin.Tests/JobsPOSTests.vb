@@ -217,4 +217,46 @@ Public Class JobsPOSTests
         End Try
     End Sub
 
+    ' MP "POS kasa" of a store without a VAT number (SKH_PDV empty in the database): the DOS receipt is still printed,
+    ' with the JIB line and no "PDV:".
+    <Fact>
+    Public Sub POSTillPrintsTheReceiptOfAStoreWithoutAVATNumber()
+        Const kljuc As String = "Software\lorneTra\LineWin"
+        Dim staraVrsta = FiskVrstaG, stariOut = FiskOutG, stariIn = FiskInG
+        Dim racun = Path.Combine(Path.GetTempPath(), "JobsPOS_" & Guid.NewGuid().ToString("N") & ".txt")
+        Using rk = Registry.CurrentUser.CreateSubKey(kljuc)
+            rk.SetValue("ELPOSProdavnica", "2")
+            rk.SetValue("ELPOSKasa", "1")
+        End Using
+        Try
+            Assert.Equal(0, ZatvoriPoruke(Sub()
+                                              Ucitaj()
+                                              InicijalizacijaPosKase()
+                                          End Sub))
+            classSklad.cacheSklad.Rows.Find(2)("SKH_PDV") = DBNull.Value
+            FiskVrstaG = FiskalniPrinter.DOS
+            FiskOutG = racun
+            FiskInG = "5##40##"
+            Using f As New MainForm
+                Dim kasa = Otvori(Of POSForm)(f, f.rpMP, f.btnMPPOS)
+                Assert.Equal(0, ZatvoriPoruke(Sub() Ucitana(kasa)))
+                GetType(Control).GetMethod("OnGotFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(kasa.txtSifra, New Object() {EventArgs.Empty})
+                Assert.Empty(Poruke(Sub() Unesi(kasa.txtSifra, "A1")))
+                Assert.Empty(Poruke(Sub() kasa.btnPrint.GetType().GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(kasa.btnPrint, New Object() {Nothing})))
+                Dim ispis = File.ReadAllText(racun).ToUpperInvariant()
+                Assert.Contains("JIB: 4200000000001", ispis)
+                Assert.DoesNotContain("  PDV:", ispis)
+                Assert.Contains("MLIJEKO", ispis)
+                kasa.Close()
+            End Using
+        Finally
+            FiskVrstaG = staraVrsta
+            FiskOutG = stariOut
+            FiskInG = stariIn
+            Registry.CurrentUser.OpenSubKey(kljuc, True)?.DeleteValue("ELPOSProdavnica", False)
+            Registry.CurrentUser.OpenSubKey(kljuc, True)?.DeleteValue("ELPOSKasa", False)
+            If File.Exists(racun) Then File.Delete(racun)
+        End Try
+    End Sub
+
 End Class
