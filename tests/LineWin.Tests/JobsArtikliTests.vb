@@ -253,4 +253,30 @@ Public Class JobsArtikliTests
         End Using
     End Sub
 
+    ''' <summary>A stored FZO part without its quantity is skipped; the parts after it still show in the grid and are saved back.</summary>
+    <Fact>
+    Public Sub ArtikliFzoKeepsThePartsAfterOneWithoutAQuantity()
+        Using f = Glavna()
+            Dim a = OtvoriSif(Of ArtikliForm)(f, f.SIFArtikli)
+            Klik(a.btnNovi)
+            a.txtFZO.Text = "F1|F2;2"
+            Dim procitano As Integer = -1
+            Using t As New Timer With {.Interval = 100}
+                AddHandler t.Tick, Sub()
+                                       For Each fzo In Application.OpenForms.OfType(Of ArtikliFZOForm)().ToList()
+                                           procitano = CType(fzo.GControl.DataSource, DataTable).Rows.Count
+                                           Klik(fzo.btnSnimi)
+                                       Next
+                                   End Sub
+                t.Start()
+                GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(a.txtFZO, New Object() {EventArgs.Empty})
+                t.Stop()
+            End Using
+            Assert.Equal(1, procitano)
+            Assert.Equal("F2;2", a.txtFZO.Text)
+            Klik(a.btnIzlaz)
+            a.Close()
+        End Using
+    End Sub
+
 End Class
