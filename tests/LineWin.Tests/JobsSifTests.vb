@@ -671,4 +671,29 @@ Public Class JobsSifTests
         End Using
     End Sub
 
+    ' A new group after one saved with a loyalty code and the web flag starts without them, so they are not saved with it.
+    <Fact>
+    Public Sub KategorijeGrupeNewGroupDoesNotTakeThePreviousGroupsLoyaltyCodeAndWebFlag()
+        Using f = Glavna()
+            classArtikliKategorije.QueueGrupeArtikala(1)
+            Dim k = OtvoriSa(Of ArtikliKategorijeForm)(f, f.rpSIF, f.SIFKategorijeGrupe)
+            Klik(k.btnNovi)
+            k.txtAGP_NAZIV.Text = "Pica"
+            k.txtAGP_LYONESS.Text = "7"
+            k.ceAGP_Web.Checked = True
+            Klik(k.btnPrintaj)
+            Klik(k.btnNovi)
+            k.txtAGP_NAZIV.Text = "Hrana"
+            Klik(k.btnPrintaj)
+            Klik(k.btnIzlaz)
+            Sacekaj()
+        End Using
+        classArtikliKategorije.QueueGrupeArtikala(1)
+        Dim t = classArtikliKategorije.cacheGrupeArtikala
+        Assert.Equal(7, Convert.ToInt32(Polje(t, "AGP_NAZIV", "Pica", "AGP_LYONESS")))
+        Assert.True(Convert.ToBoolean(Polje(t, "AGP_NAZIV", "Pica", "AGP_Web")))
+        Assert.Equal(0, Convert.ToInt32(Polje(t, "AGP_NAZIV", "Hrana", "AGP_LYONESS")))
+        Assert.False(Convert.ToBoolean(Polje(t, "AGP_NAZIV", "Hrana", "AGP_Web")))
+    End Sub
+
 End Class
