@@ -412,4 +412,31 @@ Public Class JobsRobno2Tests
         End Using
     End Sub
 
+    ' The same spread saved twice: the second save, with nothing newly entered, makes no second transfer, so the
+    ' store's stock shows A1 6, not 2.
+    <Fact>
+    Public Sub StoresStockSpreadSavedTwiceIsTransferredOnce()
+        Using f As New MainForm
+            Dim h = f.Handle
+            JobsInventureTests.Kalkulacija(f)
+            Dim p = Otvori(Of PomocniDokumentiForm)(f, f.rpMP, f.btnMPPomDok)
+            JobsNarudzbeTests.Ucitana(p)
+            JobsStalnaTests.KlikStavke(p.btnServisRaspodjeleLagera)
+            Dim r = f.MdiChildren.OfType(Of PomocniDokumentiRasporedPRI)().Single()
+            JobsInventureTests.Ucitana(r)
+            Dim lager = Function() Enumerable.Range(0, r.GVSta.RowCount).Select(Function(i) r.GVSta.GetRowCellValue(i, "RMS_SIFRA") & " " & CDec(r.GVSta.GetRowCellValue(i, "RMS_ULAZ")).ToString("0")).ToArray()
+            r.LookUpSkladista.EditValue = 2S
+            Assert.True(SacekajDok(Function() r.gvArtikalInfo.RowCount = 1))
+            r.gvArtikalInfo.FocusedRowHandle = 0
+            r.gvArtikalInfo.SetRowCellValue(0, r.colPRENOS, 4D)
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(r.btnSnimi)))
+            ZatvoriPoruke(Sub() Klik(r.btnSnimi))
+            r.LookUpSkladista.EditValue = 1S
+            r.LookUpSkladista.EditValue = 2S
+            Assert.Equal({"A1 6", "A2 20"}, lager())
+            r.Close()
+            ZatvoriPoruke(Sub() p.Close())
+        End Using
+    End Sub
+
 End Class
