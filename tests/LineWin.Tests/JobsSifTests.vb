@@ -696,4 +696,34 @@ Public Class JobsSifTests
         Assert.False(Convert.ToBoolean(Polje(t, "AGP_NAZIV", "Hrana", "AGP_Web")))
     End Sub
 
+    ' A payment method saved with a commission account (its field hidden on the screen) is edited and saved again: the
+    ' edit is saved, not refused as a missing commission account.
+    <Fact>
+    Public Sub NaciniPlacanjaEditOfAMethodWithACommissionAccountIsSaved()
+        Using f = Glavna()
+            classKonta.QueueKonta(1)
+            classNaciniPlacanja.QueueNaciniPlacanja(1)
+            Konto("2040", "Potrazivanja po karticama")
+            Konto("6590", "Provizije")
+            Dim n = OtvoriSa(Of NaciniPlacanjaForm)(f, f.rpSIF, f.SIFNaciniPlacanja)
+            Klik(n.btnNovi)
+            n.txtNP_NAZIV.Text = "Visa"
+            n.txtNP_KONTO.Text = "2040"
+            NapustiPolje(n.txtNP_KONTO)
+            n.txtNP_PROVIZIJAKONTO.Text = "6590"
+            NapustiPolje(n.txtNP_PROVIZIJAKONTO)
+            n.cboNP_TIP.EditValue = 1S
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(n.btnPrintaj)))
+            Assert.True(SacekajDok(Function() CInt(Polje(classNaciniPlacanja.cacheNaciniPlacanja, "NP_NAZIV", "Visa", "NP_ID")) > 0))
+            n.GView.FocusedRowHandle = n.GView.LocateByValue(0, n.colNP_NAZIV, "Visa")
+            Klik(n.btnIzmjeni)
+            n.txtNP_NAZIV.Text = "Visa kartica"
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(n.btnPrintaj)))
+            Klik(n.btnIzlaz)
+            Sacekaj()
+        End Using
+        classNaciniPlacanja.QueueNaciniPlacanja(1)
+        Assert.Equal("6590", Polje(classNaciniPlacanja.cacheNaciniPlacanja, "NP_NAZIV", "Visa kartica", "NP_PROVIZIJAKONTO"))
+    End Sub
+
 End Class
