@@ -104,9 +104,11 @@ Partial Public Class BuildNormeForm
             Catch webEx As WebException
                 ' Connection failures go to the shared service message; other exceptions show
                 ' their full text. Either way the row stays in the grid.
+                proxy.Abort()
                 GlobalServiceMessage("BuildNormeForm-BrisiRad", webEx.ToString)
                 Return
             Catch ex As Exception
+                proxy.Abort()
                 WarningMessage(mMsg & " " & ex.ToString)
                 Exit Sub
             End Try
@@ -236,18 +238,24 @@ Partial Public Class BuildNormeForm
                                       IsNew,
                                       Drow_DS(dRow, True)
                                       )
+            proxy.Close()
 
             ' Any non-blank reply is a rejection: the row is not added to the grid and the panel
             ' stays locked.
             If Not String.IsNullOrWhiteSpace(BS) Then
+                If Not IsNew Then dRow.RejectChanges()
                 WarningMessage(BS)
                 Exit Sub
             End If
 
         Catch webEx As WebException
+            proxy.Abort()
+            If Not IsNew Then dRow.RejectChanges()
             GlobalServiceMessage("BuildNormeForm-SnimiRad", webEx.ToString)
             Return
         Catch ex As Exception
+            proxy.Abort()
+            If Not IsNew Then dRow.RejectChanges()
             WarningMessage(mMsg & " " & ex.ToString)
             Exit Sub
         End Try
@@ -255,6 +263,7 @@ Partial Public Class BuildNormeForm
 
         If BS <> String.Empty Then
 
+            If Not IsNew Then dRow.RejectChanges()
             If IsNumeric(BS) Then
                 WarningMessage(LR(CInt(BS), -1))
             Else
@@ -383,7 +392,7 @@ Partial Public Class BuildNormeForm
             If NullToPrazno(NormaID) = "" Then Exit Sub
 
             Dim MatID As String = ""
-            MatID = NullToNula(GVMaterijal.GetRowCellValue(GVMaterijal.FocusedRowHandle, col_MaterijalID))
+            MatID = NullToPrazno(GVMaterijal.GetRowCellValue(GVMaterijal.FocusedRowHandle, col_MaterijalID))
             If MatID = "" Then Exit Sub
 
             MyRowIndex = GVMaterijal.FocusedRowHandle
@@ -415,9 +424,11 @@ Partial Public Class BuildNormeForm
                 End If
 
             Catch webEx As WebException
+                proxy.Abort()
                 GlobalServiceMessage("BuildNormeForm-BrisiMat", webEx.ToString)
                 Return
             Catch ex As Exception
+                proxy.Abort()
                 WarningMessage(mMsg & " " & ex.ToString)
                 Exit Sub
             End Try
@@ -532,18 +543,24 @@ Partial Public Class BuildNormeForm
                                          IsNew,
                                          Drow_DS(dRow, True)
                                          )
+            proxy.Close()
 
             ' Any non-blank reply is a rejection: the row is not added to the grid and the panel
             ' stays locked.
             If Not String.IsNullOrWhiteSpace(BS) Then
+                If Not IsNew Then dRow.RejectChanges()
                 WarningMessage(BS)
                 Exit Sub
             End If
 
         Catch webEx As WebException
+            proxy.Abort()
+            If Not IsNew Then dRow.RejectChanges()
             GlobalServiceMessage("BuildNormeForm-SnimiMat", webEx.ToString)
             Return
         Catch ex As Exception
+            proxy.Abort()
+            If Not IsNew Then dRow.RejectChanges()
             WarningMessage(mMsg & " " & ex.ToString)
             Exit Sub
         End Try
@@ -551,6 +568,7 @@ Partial Public Class BuildNormeForm
 
         If BS <> String.Empty Then
 
+            If Not IsNew Then dRow.RejectChanges()
             If IsNumeric(BS) Then
                 WarningMessage(LR(CInt(BS), -1))
             Else
