@@ -68,7 +68,7 @@ Partial Public Class BuildNormeForm
         MyNormaId = GVNorme.GetRowCellValue(GVNorme.FocusedRowHandle, col_NormaID)
         If NullToPrazno(MyNormaId) = "" Then Exit Sub
         Dim MasId As String = ""
-        MasId = NullToNula(GVMas.GetRowCellValue(GVMas.FocusedRowHandle, col_MasinaID))
+        MasId = NullToPrazno(GVMas.GetRowCellValue(GVMas.FocusedRowHandle, col_MasinaID))
         If MasId = "" Then Exit Sub
         MyRowIndex = GVMas.FocusedRowHandle
         ShowYesNo(LR(2362, -1) & " " & MasId, "", LR(21, -1), False)
@@ -88,9 +88,11 @@ Partial Public Class BuildNormeForm
                 Exit Sub
             End If
         Catch ex As System.Net.WebException
+            BLClient.Abort()
             GlobalServiceMessage("BuildNormeForm-BrisiMas", ex.ToString)
             Exit Sub
         Catch ex As Exception
+            BLClient.Abort()
             WarningMessage(Exception_Message & " " & ex.ToString)
             Exit Sub
         End Try
@@ -214,15 +216,21 @@ Partial Public Class BuildNormeForm
             ' IsNew tells the service whether to insert or update. A non-empty reply means the
             ' save was rejected.
             poruka = BLClient.NormeMas_Snimi(gFirmaGUID, IsNew, Drow_DS(drnm, True))
+            BLClient.Close()
             If Not String.IsNullOrWhiteSpace(poruka) Then
                 WarningMessage(poruka)
+                If Not IsNew Then drnm.RejectChanges()
                 Exit Sub
             End If
         Catch ex As System.Net.WebException
+            BLClient.Abort()
             GlobalServiceMessage("BuildNormeForm-SaveMas", ex.ToString)
+            If Not IsNew Then drnm.RejectChanges()
             Exit Sub
         Catch ex As Exception
+            BLClient.Abort()
             WarningMessage(Exception_Message & " " & ex.ToString)
+            If Not IsNew Then drnm.RejectChanges()
             Exit Sub
         End Try
         If poruka <> String.Empty Then
@@ -231,6 +239,7 @@ Partial Public Class BuildNormeForm
             Else
                 WarningMessage(poruka)
             End If
+            If Not IsNew Then drnm.RejectChanges()
             Exit Sub
         End If
         If IsNew Then
