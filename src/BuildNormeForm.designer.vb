@@ -321,7 +321,7 @@ Partial Class BuildNormeForm
 		Me.col_NS2.Name = "col_NS2"
 		Me.col_NS2.OptionsColumn.AllowEdit = False
 		Me.col_NS2.OptionsColumn.AllowFocus = False
-		Me.col_NS2.SummaryItem.FieldName = "NS2"
+		Me.col_NS2.SummaryItem.FieldName = "NMR_NS2"
 		Me.col_NS2.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
 		Me.col_NS2.Visible = True
 		Me.col_NS2.VisibleIndex = 2
@@ -339,7 +339,7 @@ Partial Class BuildNormeForm
 		Me.col_NS3.Name = "col_NS3"
 		Me.col_NS3.OptionsColumn.AllowEdit = False
 		Me.col_NS3.OptionsColumn.AllowFocus = False
-		Me.col_NS3.SummaryItem.FieldName = "NS3"
+		Me.col_NS3.SummaryItem.FieldName = "NMR_NS3"
 		Me.col_NS3.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
 		Me.col_NS3.Visible = True
 		Me.col_NS3.VisibleIndex = 3
@@ -357,7 +357,7 @@ Partial Class BuildNormeForm
 		Me.col_NS4.Name = "col_NS4"
 		Me.col_NS4.OptionsColumn.AllowEdit = False
 		Me.col_NS4.OptionsColumn.AllowFocus = False
-		Me.col_NS4.SummaryItem.FieldName = "NS4"
+		Me.col_NS4.SummaryItem.FieldName = "NMR_NS4"
 		Me.col_NS4.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
 		Me.col_NS4.Visible = True
 		Me.col_NS4.VisibleIndex = 4
@@ -375,7 +375,7 @@ Partial Class BuildNormeForm
 		Me.col_NS5.Name = "col_NS5"
 		Me.col_NS5.OptionsColumn.AllowEdit = False
 		Me.col_NS5.OptionsColumn.AllowFocus = False
-		Me.col_NS5.SummaryItem.FieldName = "NS5"
+		Me.col_NS5.SummaryItem.FieldName = "NMR_NS5"
 		Me.col_NS5.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
 		Me.col_NS5.Visible = True
 		Me.col_NS5.VisibleIndex = 5
@@ -393,7 +393,7 @@ Partial Class BuildNormeForm
 		Me.col_NS6.Name = "col_NS6"
 		Me.col_NS6.OptionsColumn.AllowEdit = False
 		Me.col_NS6.OptionsColumn.AllowFocus = False
-		Me.col_NS6.SummaryItem.FieldName = "NS6"
+		Me.col_NS6.SummaryItem.FieldName = "NMR_NS6"
 		Me.col_NS6.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
 		Me.col_NS6.Visible = True
 		Me.col_NS6.VisibleIndex = 6
@@ -411,7 +411,7 @@ Partial Class BuildNormeForm
 		Me.col_NS7.Name = "col_NS7"
 		Me.col_NS7.OptionsColumn.AllowEdit = False
 		Me.col_NS7.OptionsColumn.AllowFocus = False
-		Me.col_NS7.SummaryItem.FieldName = "NS7"
+		Me.col_NS7.SummaryItem.FieldName = "NMR_NS7"
 		Me.col_NS7.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
 		Me.col_NS7.Visible = True
 		Me.col_NS7.VisibleIndex = 7
@@ -429,7 +429,7 @@ Partial Class BuildNormeForm
 		Me.col_NS8.Name = "col_NS8"
 		Me.col_NS8.OptionsColumn.AllowEdit = False
 		Me.col_NS8.OptionsColumn.AllowFocus = False
-		Me.col_NS8.SummaryItem.FieldName = "NS8"
+		Me.col_NS8.SummaryItem.FieldName = "NMR_NS8"
 		Me.col_NS8.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
 		Me.col_NS8.Visible = True
 		Me.col_NS8.VisibleIndex = 8
@@ -447,7 +447,7 @@ Partial Class BuildNormeForm
 		Me.col_NST.Name = "col_NST"
 		Me.col_NST.OptionsColumn.AllowEdit = False
 		Me.col_NST.OptionsColumn.AllowFocus = False
-		Me.col_NST.SummaryItem.FieldName = "NST"
+		Me.col_NST.SummaryItem.FieldName = "NMR_NST"
 		Me.col_NST.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
 		Me.col_NST.Visible = True
 		Me.col_NST.VisibleIndex = 9
