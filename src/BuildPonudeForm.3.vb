@@ -245,7 +245,9 @@ Partial Public Class BuildPonudeForm
             e.Handled = True
             e.Painter.DrawObject(e.Info)
             Dim r As Rectangle = e.Bounds
-            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), r)
+            Using b As New SolidBrush(Color.FromArgb(100, 255, 0, 0))
+                e.Cache.FillRectangle(b, r)
+            End Using
             ' The border shrinks by one pixel in each direction because DrawRectangle draws its
             ' right and bottom edges at x + width and y + height, which would fall outside the
             ' bounds.
@@ -283,7 +285,9 @@ Partial Public Class BuildPonudeForm
             e.Handled = True
             e.Painter.DrawObject(e.Info)
             Dim r As Rectangle = e.Bounds
-            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), r)
+            Using b As New SolidBrush(Color.FromArgb(100, 255, 0, 0))
+                e.Cache.FillRectangle(b, r)
+            End Using
             r.Height -= 1
             r.Width -= 1
             e.Cache.DrawRectangle(Pens.Red, r)
@@ -443,7 +447,7 @@ Partial Public Class BuildPonudeForm
         dtVrsta.Dispose()
 
         ' Kind 0 is the default for a new item.
-        cboVrsta.EditValue = 0
+        cboVrsta.EditValue = CShort(0)
 
     End Sub
 
