@@ -17,6 +17,8 @@ Partial Public Class BuildPonudeForm
         ReklamiranaFaktura
     End Enum
 
+    Private boldCellFont As System.Drawing.Font
+
 
 #End Region
 
@@ -31,7 +33,11 @@ Partial Public Class BuildPonudeForm
                     e.DisplayText = ""
                 End If
             ElseIf (e.Column Is colNAZIV Or e.Column Is colRBR) AndAlso GVSta.GetRowCellValue(e.RowHandle, colVrsta) = 1 Then
-                e.Appearance.Font = New System.Drawing.Font(e.Appearance.Font.FontFamily, e.Appearance.Font.Size, FontStyle.Bold)
+                If boldCellFont Is Nothing OrElse boldCellFont.Name <> e.Appearance.Font.Name OrElse boldCellFont.Size <> e.Appearance.Font.Size Then
+                    If boldCellFont IsNot Nothing Then boldCellFont.Dispose()
+                    boldCellFont = New System.Drawing.Font(e.Appearance.Font.FontFamily, e.Appearance.Font.Size, FontStyle.Bold)
+                End If
+                e.Appearance.Font = boldCellFont
             End If
         End If
     End Sub
