@@ -44,6 +44,7 @@ Public Class CRMAMIUredjaji
             ' Only the first table of the returned set is bound.
             GCUredjaji.DataSource = ds.Tables(0)
         Catch ex As Exception
+            AWSC8.Abort()
             GlobalServiceMessage("AMIUredjaji", ex.ToString)
         End Try
     End Sub
@@ -156,6 +157,7 @@ Public Class CRMAMIUredjaji
             AWSC8.Close()
         Catch ex As Exception
             retVal = False
+            AWSC8.Abort()
             GlobalServiceMessage("AMIUredjaji-Brisi", ex.ToString)
         End Try
 
@@ -175,6 +177,7 @@ Public Class CRMAMIUredjaji
             AWSC8.Close()
         Catch ex As Exception
             retVal = False
+            AWSC8.Abort()
             GlobalServiceMessage("AMIUredjaji-Brisi", ex.ToString)
         End Try
         Return retVal
