@@ -56,7 +56,13 @@ Public Class CRMBAForm
         Dim tds As New DataSet
         Dim Poruka() As Byte = Nothing
 
-        Poruka = CC.GetAllUsersForFirma(gFirmaGUID)
+        Try
+            Poruka = CC.GetAllUsersForFirma(gFirmaGUID)
+            CC.Close()
+        Catch
+            CC.Abort()
+            Throw
+        End Try
         Dim msUser As New IO.MemoryStream(Poruka)
         tds = UnZip_MS_HDD(msUser)
 
