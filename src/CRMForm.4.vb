@@ -208,7 +208,7 @@ Partial Public Class CRMForm
 
             ' The partner code must be found in cachePartneri by its primary key. Rows.Find
             ' returns Nothing for an unknown code, and reading P_EMAIL from it then throws.
-            EMail = CType(classPartneri.cachePartneri.Rows.Find(partnerSifra)!P_EMAIL, String)
+            EMail = NullToPrazno(classPartneri.cachePartneri.Rows.Find(partnerSifra)!P_EMAIL)
 
             ' An empty address shows the warning, and no mail is sent.
             If Not String.IsNullOrEmpty(EMail) Then
@@ -238,7 +238,7 @@ Partial Public Class CRMForm
             Dim DomVal As String = GetFirma.DomVal
             DOBKUP = "Kupci"
 
-            EMail = CType(classPartneri.cachePartneri.Rows.Find(partnerSifra)!P_EMAIL, String)
+            EMail = NullToPrazno(classPartneri.cachePartneri.Rows.Find(partnerSifra)!P_EMAIL)
 
             If Not String.IsNullOrEmpty(EMail) Then
                 Dim _ref As Object() = New Object() {DOBKUP, partnerSifra, Datum, partnerNaziv, DomVal, Nothing, 0, False, False, False, False}
