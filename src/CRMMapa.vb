@@ -125,9 +125,9 @@ Public Class CRMMapa
         lblDoDatuma.Text = LR(569, -1)
         GCKomercijalisti.Text = LR(3340, -1)
 
-        ' Builds a string such as "1-3-2024" for any day in March 2024. CDate reads it using the
-        ' current culture's date order.
-        deOdDatuma.EditValue = FMDT(CDate(String.Format("1-{0}-{1}", Month(Now), Year(Now))), DateFormat.ShortDate)
+        ' Builds the first day of the current month, such as 1 March 2024 for any day in March
+        ' 2024, independent of the current culture's date order.
+        deOdDatuma.EditValue = FMDT(New DateTime(Year(Now), Month(Now), 1), DateFormat.ShortDate)
         deDodatuma.EditValue = FMDT(Now, DateFormat.ShortDate)
 
         colCRM_PARTNER.Caption = LR(452, -1) + "#"
@@ -255,6 +255,7 @@ Public Class CRMMapa
             data25 = ws25.Mape_LookupKomercijalista(gFirmaGUID)
             ws25.Close()
         Catch ex As Exception
+            ws25.Abort()
             GlobalServiceMessage(Me.GetType().Name & "-" & System.Reflection.MethodInfo.GetCurrentMethod().Name, ex.ToString)
         End Try
 
@@ -306,12 +307,13 @@ Public Class CRMMapa
             startDate = New DateTime(Year(startDate), Month(startDate), DateAndTime.Day(startDate), 0, 0, 0)
             stopDate = New DateTime(Year(stopDate), Month(stopDate), DateAndTime.Day(stopDate), 23, 59, 59)
 
-            ' If this call throws, dtPosjete keeps the table it already held. The loop below then
-            ' runs again over the previous results, or over zero rows the first time, because the
-            ' initial "tacke" table is empty.
+            ' If this call throws, dtPosjete is replaced by an empty "tacke" table, so the loop
+            ' below runs over zero rows.
             dtPosjete = Ws5.Mape_Tacke_komercijalista_Dani(gFirmaGUID, LookUpKomercijalisti.EditValue, startDate, stopDate).Tables(0)
             Ws5.Close()
         Catch ex As Exception
+            Ws5.Abort()
+            dtPosjete = New DataTable("tacke")
             GlobalServiceMessage(Me.GetType().Name & "-" & System.Reflection.MethodInfo.GetCurrentMethod().Name, ex.ToString)
         End Try
 
@@ -562,6 +564,7 @@ Public Class CRMMapa
             data_krt = Ws5.Mape_Tacke_User_Datum(gFirmaGUID, LookUpKomercijalisti.EditValue, startDate, stopDate)
             Ws5.Close()
         Catch ex As Exception
+            Ws5.Abort()
             GlobalServiceMessage(Me.GetType().Name & "-" & System.Reflection.MethodInfo.GetCurrentMethod().Name, ex.ToString)
         End Try
 
@@ -647,6 +650,7 @@ Public Class CRMMapa
             data_partneri = Ws5.Mape_Pregled_Partnera(gFirmaGUID)
             Ws5.Close()
         Catch ex As Exception
+            Ws5.Abort()
             GlobalServiceMessage(Me.GetType().Name & "-" & System.Reflection.MethodInfo.GetCurrentMethod().Name, ex.ToString)
         End Try
 
