@@ -46,6 +46,7 @@ Public Class CRMPartnerForm
         End If
     End Sub
     Private Sub PartnerCallBack(ByVal Sifra As String, ByVal Naziv As String)
+        txtSifra.Text = Sifra
         lbnSifra.Text = Naziv
     End Sub
     Private Sub btnIzlaz_Click(sender As Object, e As EventArgs) Handles btnIzlaz.Click
