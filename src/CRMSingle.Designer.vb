@@ -538,7 +538,7 @@ Partial Class CRMSingle
         Me.btnBrowse.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnBrowse.Appearance.Options.UseTextOptions = True
         Me.btnBrowse.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
-        Me.btnBrowse.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnBrowse.DialogResult = System.Windows.Forms.DialogResult.None
         Me.btnBrowse.Location = New System.Drawing.Point(466, 78)
         Me.btnBrowse.Name = "btnBrowse"
         Me.btnBrowse.Size = New System.Drawing.Size(62, 22)
