@@ -632,6 +632,9 @@ Public Class CRMSingle
                 Exit Sub
             End If
 
+            FileReader.Close()
+            FileReader.Dispose()
+
             MyFileName = Path.GetFileName(OpenDLG.FileName)
             txtFileName.Text = MyFileName
             MyFullFileName = OpenDLG.FileName
@@ -851,8 +854,10 @@ Public Class CRMSingle
                     tmp = DocType & "/" & DocName & "|" & FormatNumber(fileReader.Length / 1024, 2)
                 End If
             Catch ex As WebException
+                BL_DM.Abort()
                 GlobalServiceMessage("CRMSingle_btnBrowse_Click-Browse", ex.ToString)
             Catch ex As Exception
+                BL_DM.Abort()
                 WarningMessage(ex.ToString)
             End Try
 
