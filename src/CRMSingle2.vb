@@ -118,6 +118,7 @@ Public Class CRMSingle2
 
             If strError <> "" Then
                 WarningMessage("Service: " & strError)
+                CA.Close()
                 Exit Sub
             End If
 
@@ -125,6 +126,7 @@ Public Class CRMSingle2
 
         Catch ex As Exception
             WarningMessage("Local: " & ex.ToString)
+            CA.Abort()
             Exit Sub
         End Try
 
@@ -231,11 +233,13 @@ Public Class CRMSingle2
 
             If AdresaID <> "" Then
                 WarningMessage("Service: " & AdresaID)
+                Exit Sub
             End If
             CA.Close()
             SnimioOK = True
         Catch ex As Exception
             WarningMessage("Local: " & ex.ToString)
+            Exit Sub
         Finally
             ' Abort releases the channel when Close was never reached or threw. A plain Close on a
             ' faulted channel would throw again.
