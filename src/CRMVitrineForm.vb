@@ -174,6 +174,7 @@ Public Class CRMVitrineForm
         MRUVIT_Tip.Text = String.Empty
         MRUVIT_Status.Text = String.Empty
         GLEPartneri.EditValue = Nothing
+        txtNapomena.Text = String.Empty
 
     End Sub
 
@@ -368,7 +369,11 @@ Public Class CRMVitrineForm
 
             Exit Sub
         Finally
-            gWebClient.Close()
+            If gWebClient.State = System.ServiceModel.CommunicationState.Faulted Then
+                gWebClient.Abort()
+            Else
+                gWebClient.Close()
+            End If
         End Try
 
         ' With no table returned the grid is left empty.
@@ -444,7 +449,7 @@ Public Class CRMVitrineForm
 
                 Exit Sub
             Finally
-                gWebClient.Close()
+                If gWebClient.State = System.ServiceModel.CommunicationState.Faulted Then gWebClient.Abort() Else gWebClient.Close()
             End Try
 
             ' New rows need the server's ID and the partner columns, hence the full reload.
@@ -502,6 +507,7 @@ Public Class CRMVitrineForm
                     MRUVIT_Tip.Text = GView.GetRowCellValue(GView.FocusedRowHandle, colVIT_Tip)
                     MRUVIT_Status.Text = GView.GetRowCellValue(GView.FocusedRowHandle, colVIT_Status)
                     GLEPartneri.EditValue = GView.GetRowCellValue(GView.FocusedRowHandle, colVIT_Smjestaj)
+                    txtNapomena.Text = Convert.ToString(GView.GetRowCellValue(GView.FocusedRowHandle, colVIT_Napomena))
 
                     myRowIndex = GView.FocusedRowHandle
 
@@ -563,7 +569,7 @@ Public Class CRMVitrineForm
                             WarningMessage(ex.ToString)
                             Exit Sub
                         Finally
-                            gWebClient.Close()
+                            If gWebClient.State = System.ServiceModel.CommunicationState.Faulted Then gWebClient.Abort() Else gWebClient.Close()
                         End Try
 
                     End If
