@@ -295,9 +295,9 @@ Public Class CarinskeTarifeForm
 		Dim posto As Decimal = CDec(GView.GetFocusedRowCellValue(colCT_STOPA).ToString)
 		tarifa_id = GView.GetFocusedRowCellValue(colCT_ID).ToString
 
-		' Only CT_NACIN = 0 gets the percent sign; values 1 to 3 show the bare number. For
+		' Even CT_NACIN values (0 and 2) get the percent sign; odd values show the bare number. For
 		' example, name "X" with rate 5 and mode 0 becomes "X (5%)".
-		If GView.GetFocusedRowCellValue(colCT_NACIN) = 0 Then
+		If CInt(GView.GetFocusedRowCellValue(colCT_NACIN)) Mod 2 = 0 Then
 			tarifa &= " (" & posto & "%)"
 		Else
 			tarifa &= " (" & posto & ")"
@@ -476,7 +476,7 @@ Public Class CarinskeTarifeForm
 			Return
 		End If
 
-		If isNew AndAlso classCarinskeTarife.cacheCarinskeTarife.Rows.Contains(txtCT_ID.Text) Then
+		If isNew AndAlso classCarinskeTarife.cacheCarinskeTarife.Rows.Contains(txtCT_ID.Text.Replace(" ", "")) Then
 			WarningMessage(LR(173))
 			Return
 		End If
