@@ -111,7 +111,7 @@ Partial Public Class CjenDobavBeldeliaForm
 		Next
 		' Runs once after the loop, so the in-memory supplier list stops showing the edited rows
 		' as changed.
-		puniCjenovnikDobavljacaDT.AcceptChanges()
+		If puniCjenovnikDobavljacaDT IsNot Nothing Then puniCjenovnikDobavljacaDT.AcceptChanges()
 		' Store price rows are keyed by store plus item code.
 		Dim row3 As DataRow = classCjenovnik.cacheSkladCijene.Rows.Find({SkladisteCijena, gvCijene.GetFocusedRowCellValue(colSKC_SIFRA)})
 		If row3 IsNot Nothing Then
