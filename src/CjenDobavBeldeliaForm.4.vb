@@ -250,12 +250,13 @@ Partial Public Class CjenDobavBeldeliaForm
         ucitanaVPC = CDec(ceVPC.EditValue)
         ucitanaMPC = CDec(ceMPC.EditValue)
 
-        ' Unlike SetovanjeArtiklaNaCjenovniku, ceNC is not disabled here before the states are
-        ' applied, so it keeps its enabled state from earlier.
+        ' As in SetovanjeArtiklaNaCjenovniku, ceNC is disabled here before the states are
+        ' applied and re-enabled only for states that include the agreed price.
         Dim fiksnanc_ As Short
         fiksnanc_ = gvCjeneDobavljaca.GetFocusedRowCellValue(colCD_FIKSNANC)
 
         isLoading = True
+        ceNC.Enabled = False
         Select Case fiksnanc_
 
             Case 0
@@ -452,7 +453,7 @@ Partial Public Class CjenDobavBeldeliaForm
         Else
             ' The progress indicator appears only while puniCjenovnikDobavljacaDT is Nothing.
             If puniCjenovnikDobavljacaDT Is Nothing Then 'napravljeno da ne viče dok god to malo traje
-                ProgresStanjaCjen.Location = New Point(Left + GCCijene.Width \ 2 - ProgresStanjaCjen.Width \ 2, 150)
+                ProgresStanjaCjen.Location = New Point(GCCijene.Left + GCCijene.Width \ 2 - ProgresStanjaCjen.Width \ 2, 150)
                 ProgresStanjaCjen.Visible = True 'da se vidi da se nešto događa
             End If
             PopulateGridovaProdaje_Nabavke_Async(gvCijene.GetFocusedRowCellValue(colSKC_SIFRA))
