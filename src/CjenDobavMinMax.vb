@@ -55,6 +55,7 @@ Public Class CjenDobavMinMax
             OKMessage("Snimljeno!!!" & vbCrLf &
             "Ovo je batch snimanje u bazu tako da vaši lokalni cache cjenovnici nakon ovoga nisu ažurni.")
         Catch ex As Exception
+            CRMS.Abort()
             GlobalServiceMessage("cjendobav_snimiMinMax", ex.ToString)
         End Try
     End Sub
