@@ -148,7 +148,7 @@ Partial Public Class CjenovnikForm
         Case Keys.F9
           ' The value is read before the filter is rewritten, because the focused row can change
           ' once the filter changes. An empty cell leaves sort and filter as they were.
-          Dim bq As String = GView.GetFocusedRowCellValue(colGRUPA)
+          Dim bq As String = Convert.ToString(GView.GetFocusedRowCellValue(colGRUPA))
           If Not String.IsNullOrEmpty(bq) Then
             ' Each F9–F12 key sorts by catalog number, clears every column filter, then writes the
             ' focused value into the auto-filter row. Only the new single-column filter remains.
@@ -161,7 +161,7 @@ Partial Public Class CjenovnikForm
           End If
 
         Case Keys.F10
-          Dim bq As String = GView.GetFocusedRowCellValue(colART_MARKA)
+          Dim bq As String = Convert.ToString(GView.GetFocusedRowCellValue(colART_MARKA))
           If Not String.IsNullOrEmpty(bq) Then
             Me.GView.SortInfo.ClearAndAddRange(New DevExpress.XtraGrid.Columns.GridColumnSortInfo() {New DevExpress.XtraGrid.Columns.GridColumnSortInfo(colART_KATBR, DevExpress.Data.ColumnSortOrder.Ascending)})
             GView.BeginUpdate()
@@ -171,7 +171,7 @@ Partial Public Class CjenovnikForm
           End If
 
         Case Keys.F11
-          Dim bq As String = GView.GetFocusedRowCellValue(colART_RANG)
+          Dim bq As String = Convert.ToString(GView.GetFocusedRowCellValue(colART_RANG))
           If Not String.IsNullOrEmpty(bq) Then
             Me.GView.SortInfo.ClearAndAddRange(New DevExpress.XtraGrid.Columns.GridColumnSortInfo() {New DevExpress.XtraGrid.Columns.GridColumnSortInfo(colART_KATBR, DevExpress.Data.ColumnSortOrder.Ascending)})
             GView.BeginUpdate()
@@ -181,7 +181,7 @@ Partial Public Class CjenovnikForm
           End If
 
         Case Keys.F12
-          Dim bq As String = GView.GetFocusedRowCellValue(colART_ZAMJENSKI)
+          Dim bq As String = Convert.ToString(GView.GetFocusedRowCellValue(colART_ZAMJENSKI))
           If Not String.IsNullOrEmpty(bq) Then
             Me.GView.SortInfo.ClearAndAddRange(New DevExpress.XtraGrid.Columns.GridColumnSortInfo() {New DevExpress.XtraGrid.Columns.GridColumnSortInfo(colART_KATBR, DevExpress.Data.ColumnSortOrder.Ascending)})
             GView.BeginUpdate()
