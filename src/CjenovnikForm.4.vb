@@ -225,6 +225,7 @@ Partial Public Class CjenovnikForm
             Me.PanelVrati.Visible = True
             SetHourGlass(False)
         Else
+            clCjenovnik.Dispose()
             SetHourGlass(False)
             WarningMessage("Ne postoje artikli za vraćanje u Cjenovnik")
         End If
