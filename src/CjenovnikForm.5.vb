@@ -259,7 +259,10 @@ Partial Public Class CjenovnikForm
                     cfClient.Cjenovnik_Aktiviraj_VratiKoImaNaStanju(gFirmaGUID)
                     cfClient.Close()
                 Catch ex As Exception
+                    cfClient.Abort()
                     GlobalServiceMessage("CjenovnikForm_Servis19", ex.ToString)
+                    cboOpcije.EditValue = Nothing
+                    SetHourGlass(False)
                     Exit Sub
                 End Try
 
@@ -315,10 +318,14 @@ Partial Public Class CjenovnikForm
                     ' cache is not reloaded.
                     If status <> "" Then
                         WarningMessage(status)
+                        cboOpcije.EditValue = Nothing
+                        SetHourGlass(False)
                         Exit Sub
                     End If
                 Catch ex As Exception
+                    cfClient.Abort()
                     GlobalServiceMessage("CjenovnikForm_Servis25_DeaktivacijaCijena", ex.ToString)
+                    cboOpcije.EditValue = Nothing
                     Exit Sub
                 End Try
 
@@ -343,10 +350,14 @@ Partial Public Class CjenovnikForm
                     cfClient.Close()
                     If status <> "" Then
                         WarningMessage(status)
+                        cboOpcije.EditValue = Nothing
+                        SetHourGlass(False)
                         Exit Sub
                     End If
                 Catch ex As Exception
+                    cfClient.Abort()
                     GlobalServiceMessage("CjenovnikForm_Servis25_DeaktivacijaCijenaStanja", ex.ToString)
+                    cboOpcije.EditValue = Nothing
                     Exit Sub
                 End Try
 
@@ -441,10 +452,10 @@ Partial Public Class CjenovnikForm
         Catch
         End Try
         Dim i As Integer = 0
-        ' This loop is outside the Try. Every hidden grid column's FieldName must still be in dt
-        ' here, including any column already dropped above.
+        ' This loop is outside the Try. A hidden grid column is removed only when its FieldName
+        ' is still in dt here.
         For i = 0 To GView.Columns.Count - 1
-            If GView.Columns(i).VisibleIndex < 0 Then
+            If GView.Columns(i).VisibleIndex < 0 AndAlso dt.Columns.Contains(GView.Columns(i).FieldName) Then
                 dt.Columns.Remove(GView.Columns(i).FieldName)
             End If
         Next
