@@ -230,6 +230,7 @@ Partial Public Class CjenovnikForm
 
                     Try
                         XSQL = XSvc.Cjenovnik_ImportExcel_Novi(gFirmaGUID, XDS, CShort(Nacin), _VrstaSkladista)
+                        XSvc.Close()
                         ' The service returns an empty string on success. Any other text is an
                         ' error message, and then the cache and grid are left as they were.
                         If XSQL <> "" Then
@@ -239,6 +240,7 @@ Partial Public Class CjenovnikForm
                         End If
                     Catch ex As Exception
                         SetHourGlass(False)
+                        XSvc.Abort()
                         GlobalServiceMessage("ExcellCallBack_ImportExcel_Novi", ex.ToString)
                         Exit Sub
                     End Try
@@ -334,6 +336,7 @@ Partial Public Class CjenovnikForm
 
             CloudService.Close()
         Catch ex As Exception
+            CloudService.Abort()
             GlobalServiceMessage("CjenovnikForm_ObojiBezPrometa", ex.ToString)
             Exit Sub
         End Try
