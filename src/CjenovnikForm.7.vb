@@ -298,11 +298,9 @@ Partial Public Class CjenovnikForm
 
                 classCjenovnik.cacheSkladCijene.AcceptChanges()
 
-                ' The XML cache is rewritten only while rows remain. Deleting the last row leaves
-                ' the file unwritten.
-                If classCjenovnik.cacheSkladCijene.Rows.Count > 0 Then
-                    WriteCacheXML_Async(classCjenovnik.cacheSkladCijene, "tblSkladCijene", Now)
-                End If
+                ' The XML cache is rewritten after every successful delete, even when no rows
+                ' remain.
+                WriteCacheXML_Async(classCjenovnik.cacheSkladCijene, "tblSkladCijene", Now)
             End If
 
             ' A row at index 0 is never reselected. With a filter active, the previous row is
