@@ -348,7 +348,7 @@ Partial Class CjenovnikLabeleForm
         Me.btnAdd.Appearance.Options.UseFont = True
         Me.btnAdd.Appearance.Options.UseTextOptions = True
         Me.btnAdd.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
-        Me.btnAdd.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnAdd.DialogResult = System.Windows.Forms.DialogResult.None
         Me.btnAdd.Location = New System.Drawing.Point(566, 12)
         Me.btnAdd.Name = "btnAdd"
         Me.btnAdd.Size = New System.Drawing.Size(32, 32)
@@ -362,7 +362,7 @@ Partial Class CjenovnikLabeleForm
         Me.btnRemove.Appearance.Options.UseFont = True
         Me.btnRemove.Appearance.Options.UseTextOptions = True
         Me.btnRemove.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
-        Me.btnRemove.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnRemove.DialogResult = System.Windows.Forms.DialogResult.None
         Me.btnRemove.Location = New System.Drawing.Point(566, 50)
         Me.btnRemove.Name = "btnRemove"
         Me.btnRemove.Size = New System.Drawing.Size(32, 32)
@@ -376,7 +376,7 @@ Partial Class CjenovnikLabeleForm
         Me.btnAll.Appearance.Options.UseFont = True
         Me.btnAll.Appearance.Options.UseTextOptions = True
         Me.btnAll.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
-        Me.btnAll.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnAll.DialogResult = System.Windows.Forms.DialogResult.None
         Me.btnAll.Location = New System.Drawing.Point(559, 420)
         Me.btnAll.Name = "btnAll"
         Me.btnAll.Size = New System.Drawing.Size(48, 32)
