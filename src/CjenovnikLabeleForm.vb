@@ -87,7 +87,9 @@ Public Class CjenovnikLabeleForm
                 ListaA = BL_Cloud.Oboji_BezStanja(gFirmaGUID, MySklad).Tables(0)
                 BL_Cloud.Close()
             Catch ex As Exception
+                BL_Cloud.Abort()
                 ' On failure the grid is not rebound, so it keeps showing its earlier view.
+                If DVM IsNot Nothing Then DTM = DVM.Table
                 GlobalServiceMessage("CjenovnikLabeleForm-MySklad", ex.ToString)
                 SetHourGlass(False)
                 Exit Sub
@@ -160,6 +162,7 @@ Public Class CjenovnikLabeleForm
         Call Printaj()
     End Sub
     Private Sub btnAdd_Click(sender As Object, e As EventArgs) Handles btnAdd.Click
+        If GView.FocusedRowHandle < 0 Then Exit Sub
         Dim DR As DataRow = DTP.NewRow
         DR("SKC_SIFRA") = GView.GetFocusedRowCellValue(colSKC_SIFRA)
         DR("ART_NAZIV") = GView.GetFocusedRowCellValue(colART_NAZIV)
@@ -305,7 +308,7 @@ Public Class CjenovnikLabeleForm
                     xOrder = GVPrint.SortedColumns(iCol).SortOrder.ToString()
                 Next
             End If
-            If xOrder = "Ascending" Or xOrder = "" Then
+            If xOrder = "Ascending" Or xOrder = "" Or xOrder = "ASC" Then
                 xOrder = "ASC"
             Else
                 xOrder = "DESC"
