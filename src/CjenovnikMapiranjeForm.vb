@@ -80,7 +80,7 @@ Public Class CjenovnikMapiranjeForm
             ' HDR=Yes makes the first sheet row the column names, which are the names offered for
             ' mapping.
             Dim oleConnStr12 As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & txtDatoteka.Text & ";Extended Properties='Excel 12.0 Xml;HDR=" & HDR & ";'"
-            Dim oleConnStr14 As String = "Provider=Microsoft.ACE.OLEDB.14.0;Data Source=" & txtDatoteka.Text & ";ExtendedProperties=""Excel 12.0;HDR=" & HDR & ";"""
+            Dim oleConnStr14 As String = "Provider=Microsoft.ACE.OLEDB.14.0;Data Source=" & txtDatoteka.Text & ";Extended Properties=""Excel 12.0;HDR=" & HDR & ";"""
 
             Dim oleXL As OleDbConnection
 
@@ -114,39 +114,42 @@ Public Class CjenovnikMapiranjeForm
 
             End If
 
-            If oleXL.State = ConnectionState.Open Then
-                Dim dt As New DataTable
-                dt = oleXL.GetOleDbSchemaTable(OleDbSchemaGuid.Tables, New Object() {Nothing, Nothing, Nothing, "TABLE"})
-                Dim item As DataRow
+            Try
+                If oleXL.State = ConnectionState.Open Then
+                    Dim dt As New DataTable
+                    dt = oleXL.GetOleDbSchemaTable(OleDbSchemaGuid.Tables, New Object() {Nothing, Nothing, Nothing, "TABLE"})
+                    Dim item As DataRow
 
-                For Each item In dt.Rows
-                    Dim TendName As String = item("TABLE_NAME").ToString()
+                    For Each item In dt.Rows
+                        Dim TendName As String = item("TABLE_NAME").ToString()
 
-                    ' Excel sheet names come back with a trailing "$" and may contain spaces, so
-                    ' they are bracketed.
-                    Dim oleXLcmd As New OleDbCommand("SELECT * FROM [" & TendName & "]", oleXL)
-                    oleXLcmd.CommandType = CommandType.Text
-                    Dim dt2 As New DataTable(TendName)
-                    ' A new DataSet is made for every sheet, so after the loop retDS holds only
-                    ' the last sheet the schema lists, and the column names below come from that
-                    ' sheet.
-                    retDS = New DataSet
-                    retDS.Tables.Add(dt2)
+                        ' Excel sheet names come back with a trailing "$" and may contain spaces, so
+                        ' they are bracketed.
+                        Dim oleXLcmd As New OleDbCommand("SELECT * FROM [" & TendName & "]", oleXL)
+                        oleXLcmd.CommandType = CommandType.Text
+                        Dim dt2 As New DataTable(TendName)
+                        ' A new DataSet is made for every sheet, so after the loop retDS holds only
+                        ' the last sheet the schema lists, and the column names below come from that
+                        ' sheet.
+                        retDS = New DataSet
+                        retDS.Tables.Add(dt2)
 
-                    Dim dxlAdapter As New OleDbDataAdapter(oleXLcmd)
-                    dxlAdapter.Fill(dt2)
-                    dxlAdapter.Dispose()
-                Next
+                        Dim dxlAdapter As New OleDbDataAdapter(oleXLcmd)
+                        dxlAdapter.Fill(dt2)
+                        dxlAdapter.Dispose()
+                    Next
 
-                oleXL.Close()
-            End If
-            oleXL.Dispose()
+                    oleXL.Close()
+                End If
+            Finally
+                oleXL.Dispose()
+            End Try
 
 
             Dim i As Integer = 0
             ' This needs at least one sheet to have been read; with none, retDS is still Nothing
-            ' here. Column names are appended, so browsing a second file adds to the names already
-            ' listed.
+            ' here. The list is cleared first, so only the column names of this file are listed.
+            LBExcel.Items.Clear()
             For i = 0 To retDS.Tables(0).Columns.Count - 1 Step 1
                 LBExcel.Items.Add(retDS.Tables(0).Columns(i).ColumnName)
             Next
@@ -237,7 +240,7 @@ Public Class CjenovnikMapiranjeForm
         Dim HDR As String = "Yes"
         Dim oleConnStr As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & txtDatoteka.Text & ";Extended Properties=""Excel 8.0;"""
         Dim oleConnStr12 As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & txtDatoteka.Text & ";Extended Properties='Excel 12.0 Xml;HDR=" & HDR & ";'"
-        Dim oleConnStr14 As String = "Provider=Microsoft.ACE.OLEDB.14.0;Data Source=" & txtDatoteka.Text & ";ExtendedProperties=""Excel 12.0;HDR=" & HDR & ";"""
+        Dim oleConnStr14 As String = "Provider=Microsoft.ACE.OLEDB.14.0;Data Source=" & txtDatoteka.Text & ";Extended Properties=""Excel 12.0;HDR=" & HDR & ";"""
         Dim oleXL As OleDbConnection
 
         'Ako radiš 64bitnu aplikaciju tada ne možeš raditi sa ACE.OLEDB ... čitaj o tome 
@@ -274,34 +277,36 @@ Public Class CjenovnikMapiranjeForm
 
         ' The file is read again at save time, so the upload reflects the file as it is now, not
         ' as it was when browsed.
-        If oleXL.State = ConnectionState.Open Then
-            Dim dtExcel As New DataTable
-            dtExcel = oleXL.GetOleDbSchemaTable(OleDbSchemaGuid.Tables, New Object() {Nothing, Nothing, Nothing, "TABLE"})
+        Try
+            If oleXL.State = ConnectionState.Open Then
+                Dim dtExcel As New DataTable
+                dtExcel = oleXL.GetOleDbSchemaTable(OleDbSchemaGuid.Tables, New Object() {Nothing, Nothing, Nothing, "TABLE"})
 
-            For Each dr In dtExcel.Rows
-                Dim TendName As String = dr("TABLE_NAME").ToString()
+                For Each dr In dtExcel.Rows
+                    Dim TendName As String = dr("TABLE_NAME").ToString()
 
-                Dim oleXLcmd As New OleDbCommand("SELECT * FROM [" & TendName & "]", oleXL)
-                oleXLcmd.CommandType = CommandType.Text
+                    Dim oleXLcmd As New OleDbCommand("SELECT * FROM [" & TendName & "]", oleXL)
+                    oleXLcmd.CommandType = CommandType.Text
 
-                Dim dt2 As New DataTable(TendName)
-                ' The DataSet is rebuilt per sheet just as when browsing, so the upload carries
-                ' the last sheet plus the pairs table, in that order.
-                retDS = New DataSet("DS")
-                retDS.Tables.Add(dt2)
+                    Dim dt2 As New DataTable(TendName)
+                    ' The DataSet is rebuilt per sheet just as when browsing, so the upload carries
+                    ' the last sheet plus the pairs table, in that order.
+                    retDS = New DataSet("DS")
+                    retDS.Tables.Add(dt2)
 
-                Dim dxlAdapter As New OleDbDataAdapter(oleXLcmd)
-                dxlAdapter.Fill(dt2)
-                dxlAdapter.Dispose()
-                ' The pairs table is copied because a DataTable can belong to only one DataSet,
-                ' and dt would be added again for each sheet.
-                retDS.Tables.Add(dt.Copy)
-            Next
+                    Dim dxlAdapter As New OleDbDataAdapter(oleXLcmd)
+                    dxlAdapter.Fill(dt2)
+                    dxlAdapter.Dispose()
+                    ' The pairs table is copied because a DataTable can belong to only one DataSet,
+                    ' and dt would be added again for each sheet.
+                    retDS.Tables.Add(dt.Copy)
+                Next
 
-            oleXL.Close()
-        End If
-
-        oleXL.Dispose()
+                oleXL.Close()
+            End If
+        Finally
+            oleXL.Dispose()
+        End Try
 
         ' CShort throws on a mySkladID above 32767. The caller must set mySkladID before saving.
         Dim sk As New classSklad(CShort(mySkladID))
@@ -325,6 +330,8 @@ Public Class CjenovnikMapiranjeForm
         Catch ex As Exception
             GlobalServiceMessage("CjenovnikMapiranjeForm-Snimi", ex.ToString)
             Exit Sub
+        Finally
+            If sc2.State = System.ServiceModel.CommunicationState.Opened Then sc2.Close() Else sc2.Abort()
         End Try
 
         retDS.Dispose()
