@@ -160,14 +160,14 @@ Public Class CloudForm
         licClient.Endpoint.Address = New System.ServiceModel.EndpointAddress(GetManagementURI("CloudLicence"))
         Dim ErrorSoapMessage As String = String.Empty
 
-        ' On failure the grid stays empty. Finally still closes the client after Exit Sub.
+        ' On failure the grid stays empty. Finally still releases the client after Exit Sub.
         Try
             ds = licClient.Firme_PopulateDG(BAToken)
         Catch ex As Exception
             WarningMessage(ex.ToString)
             Exit Sub
         Finally
-            licClient.Close()
+            If licClient.State = CommunicationState.Faulted Then licClient.Abort() Else licClient.Close()
         End Try
 
 
@@ -230,20 +230,25 @@ Public Class CloudForm
         Dim CLForma As New CloudFormCrna()
         CLForma.myFirmaID = Me.GView.GetFocusedRowCellValue(Me.colF_FIRMAID)
         ' An empty date leaves myDatum at the dialog's default.
-        If Me.GView.GetFocusedRowCellValue(Me.coldatumCrnaLista).ToString <> "" Then CLForma.myDatum = Me.GView.GetFocusedRowCellValue(Me.coldatumCrnaLista)
+        If Convert.ToString(Me.GView.GetFocusedRowCellValue(Me.coldatumCrnaLista)) <> "" Then CLForma.myDatum = Me.GView.GetFocusedRowCellValue(Me.coldatumCrnaLista)
         CLForma.myCheck = Me.GView.GetFocusedRowCellValue(Me.colF_CRNALISTA)
         CLForma.myCallBack = New SetTriStringaDelegat(AddressOf CrnaCallBack)
         CLForma.Show()
     End Sub
 
     ''' <summary>
-    ''' Changes only the grid row focused when the callback runs, and FirmaID is not used to find
-    ''' it. The dialog is shown modeless, so focus may have moved since it opened.
+    ''' Changes the grid row whose firm ID matches FirmaID, not the row focused when the callback
+    ''' runs. The dialog is shown modeless, so focus may have moved since it opened.
     ''' </summary>
     Private Sub CrnaCallBack(ByVal FirmaID As String, ByVal Datum As String, ByVal CheckCrna As String)
 
-        Me.GView.SetFocusedRowCellValue(Me.coldatumCrnaLista, Datum)
-        Me.GView.SetFocusedRowCellValue(Me.colF_CRNALISTA, CheckCrna)
+        For i As Integer = 0 To Me.GView.DataRowCount - 1
+            If Convert.ToString(Me.GView.GetRowCellValue(i, Me.colF_FIRMAID)) = FirmaID Then
+                Me.GView.SetRowCellValue(i, Me.coldatumCrnaLista, Datum)
+                Me.GView.SetRowCellValue(i, Me.colF_CRNALISTA, CheckCrna)
+                Exit For
+            End If
+        Next
         Me.GView.RefreshData()
 
 
