@@ -168,6 +168,7 @@ Public Class ComplexniForm
 	''' </summary>
 	Private Sub PopulateGridArtikal2()
 		dsArtikal2.Clear()
+		ButtonsEnabled()
 		Dim sArtSifra As String = NullToPrazno(DirectCast(GCArtikal.FocusedView, ColumnView).GetRowCellValue(DirectCast(GCArtikal.FocusedView, ColumnView).FocusedRowHandle, col_ART_SIFRA))
 		If sArtSifra = "" Then Return
 		Dim c As New CloudHotel.CloudHotelClient
@@ -393,6 +394,7 @@ Public Class ComplexniForm
 			btnPrintaj.Text = LR(160, 0)
 			btnIzlaz.Text = LR(56, 1)
 			cboOpcije.Visible = True
+			ButtonsEnabled()
 		End If
 	End Sub
 
@@ -476,7 +478,7 @@ Public Class ComplexniForm
 		Dim Header3 As String = My.Application.Info.Copyright
 		Dim Footer1 As String = "[Page # of Pages #]"
 		Dim Footer2 As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
-		Dim sRez As String = CStr(DirectCast(GCArtikal2.FocusedView, ColumnView).GetRowCellValue(DirectCast(GCArtikal2.FocusedView, ColumnView).FocusedRowHandle, col_ART_NAZIV))
+		Dim sRez As String = CStr(DirectCast(GCArtikal.FocusedView, ColumnView).GetRowCellValue(DirectCast(GCArtikal.FocusedView, ColumnView).FocusedRowHandle, col_ART_NAZIV))
 		Header2 = LR(2692, -1) & " - " & sRez
 		If GetFirma.DatumNaDokumentima = True Then
 			Footer2 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & CStr(Now)
@@ -529,6 +531,7 @@ Public Class ComplexniForm
 			If myRowIndex > 0 And dvArtikal2.Count > 0 Then
 				GView.SelectRow(myRowIndex - 1)
 			End If
+			ButtonsEnabled()
 		End If
 	End Sub
 
