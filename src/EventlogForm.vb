@@ -68,6 +68,7 @@ Public Class EventlogForm
 
             ws.Close()
         Catch ex As Exception
+            ws.Abort()
             MessageBox.Show(ex.ToString)
         End Try
 
@@ -109,14 +110,16 @@ Public Class EventlogForm
                     Catch ex As Exception
                         MessageBox.Show(ex.ToString)
                         Exit Sub
+                    Finally
+                        If ws.State <> ServiceModel.CommunicationState.Closed Then ws.Abort()
                     End Try
 
-                    If vROWindex > 0 And GView.RowCount > 0 Then
+                    If vROWindex >= 0 And GView.RowCount > 0 Then
 
                         GView.DeleteRow(vROWindex)
                         GView.ClearSelection()
-                        GView.SelectRow(vROWindex - 1)
-                        GView.FocusedRowHandle = vROWindex - 1
+                        GView.SelectRow(Math.Max(vROWindex - 1, 0))
+                        GView.FocusedRowHandle = Math.Max(vROWindex - 1, 0)
 
                     End If
 
@@ -153,6 +156,8 @@ Public Class EventlogForm
                     Catch ex As Exception
                         MessageBox.Show(ex.ToString)
                         Exit Sub
+                    Finally
+                        If ws.State <> ServiceModel.CommunicationState.Closed Then ws.Abort()
                     End Try
 
                     PopulateGrid()
