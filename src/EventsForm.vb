@@ -328,6 +328,9 @@ Public Class EventsForm
                     ojoins.Dispose()
                     Exit Sub
                 End If
+            Else
+                ojoins.Dispose()
+                Exit Sub
             End If
 
             ojoins.Dispose()
