@@ -250,6 +250,7 @@ Public Class EvidencijaSerBrPrenosnice
             ' decKolicina holds the focused line's RMS_ULAZ, the target total for all entries of
             ' that line.
             decKolicina = GVSta.GetFocusedRowCellValue(colRMS_ULAZ)
+            RepopulateSerBr()
         End If
 
         ' Focus changes are handled only from here on. The hourglass set in Load ends here.
@@ -605,8 +606,8 @@ Public Class EvidencijaSerBrPrenosnice
                             gvStavke.SetRowCellValue(I, colSB_SIFRA2, GVSta.GetFocusedRowCellValue(colRMS_SIFRA))
 
 
-                            CType(GCSerBr2.DataSource, DataView).Table.Rows(gvStavke.ViewRowHandleToDataSourceIndex(I)).Item("SB_STANJE") = minus
-                            CType(GCSerBr2.DataSource, DataView).Table.Rows(gvStavke.ViewRowHandleToDataSourceIndex(I)).Item("SB_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
+                            CType(GCSerBr2.DataSource, DataView).Item(gvStavke.ViewRowHandleToDataSourceIndex(I)).Row.Item("SB_STANJE") = minus
+                            CType(GCSerBr2.DataSource, DataView).Item(gvStavke.ViewRowHandleToDataSourceIndex(I)).Row.Item("SB_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
 
 
                             Nasao = True
@@ -621,8 +622,8 @@ Public Class EvidencijaSerBrPrenosnice
                                     minus += gvStavke.GetRowCellValue(I, colSB_STANJE2)
                                     gvStavke.SetRowCellValue(I, colSB_STANJE2, minus)
                                     gvStavke.SetRowCellValue(I, colSB_SIFRA2, GVSta.GetFocusedRowCellValue(colRMS_SIFRA))
-                                    CType(GCSerBr2.DataSource, DataView).Table.Rows(gvStavke.ViewRowHandleToDataSourceIndex(I)).Item("SB_STANJE") = minus
-                                    CType(GCSerBr2.DataSource, DataView).Table.Rows(gvStavke.ViewRowHandleToDataSourceIndex(I)).Item("SB_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
+                                    CType(GCSerBr2.DataSource, DataView).Item(gvStavke.ViewRowHandleToDataSourceIndex(I)).Row.Item("SB_STANJE") = minus
+                                    CType(GCSerBr2.DataSource, DataView).Item(gvStavke.ViewRowHandleToDataSourceIndex(I)).Row.Item("SB_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
 
                                     Nasao = True
                                     Exit For
@@ -633,8 +634,8 @@ Public Class EvidencijaSerBrPrenosnice
                                 minus += gvStavke.GetRowCellValue(I, colSB_STANJE2)
                                 gvStavke.SetRowCellValue(I, colSB_STANJE2, minus)
                                 gvStavke.SetRowCellValue(I, colSB_SIFRA2, GVSta.GetFocusedRowCellValue(colRMS_SIFRA))
-                                CType(GCSerBr2.DataSource, DataView).Table.Rows(gvStavke.ViewRowHandleToDataSourceIndex(I)).Item("SB_STANJE") = minus
-                                CType(GCSerBr2.DataSource, DataView).Table.Rows(gvStavke.ViewRowHandleToDataSourceIndex(I)).Item("SB_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
+                                CType(GCSerBr2.DataSource, DataView).Item(gvStavke.ViewRowHandleToDataSourceIndex(I)).Row.Item("SB_STANJE") = minus
+                                CType(GCSerBr2.DataSource, DataView).Item(gvStavke.ViewRowHandleToDataSourceIndex(I)).Row.Item("SB_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
 
 
                                 Nasao = True
@@ -672,9 +673,6 @@ Public Class EvidencijaSerBrPrenosnice
                     drDS("SB_STAID") = GVSta.GetFocusedRowCellValue(colRMS_ID)
                     dtSerBr2.Rows.Add(drDS)
                 End If
-                ' dodajRowIndex comes from the click on the source grid. A double-click raises
-                ' Click first, so it points at the same row.
-                If Not isUlazi Then dtSerBr1.Rows(gvSerBr1.GetDataSourceRowIndex(dodajRowIndex))("SB_STANJE") = Ostatak
             Else
                 'sve ide
                 For I = 0 To gvStavke.RowCount - 1
@@ -682,13 +680,13 @@ Public Class EvidencijaSerBrPrenosnice
                     If myTIP = 3 Then
 
                         If CDate(gvStavke.GetRowCellValue(I, colSB_ROK2)) = CDate(drR("SB_ROK")) Then
-                            minus += gvStavke.GetRowCellValue(I, colSB_STANJE2)
+                            minus = drR("SB_STANJE") + gvStavke.GetRowCellValue(I, colSB_STANJE2)
                             gvStavke.SetRowCellValue(I, colSB_STANJE2, minus)
                             gvStavke.SetRowCellValue(I, colSB_SIFRA2, GVSta.GetFocusedRowCellValue(colRMS_SIFRA))
 
 
-                            CType(GCSerBr2.DataSource, DataView).Table.Rows(gvStavke.ViewRowHandleToDataSourceIndex(I)).Item("SB_STANJE") = minus
-                            CType(GCSerBr2.DataSource, DataView).Table.Rows(gvStavke.ViewRowHandleToDataSourceIndex(I)).Item("SB_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
+                            CType(GCSerBr2.DataSource, DataView).Item(gvStavke.ViewRowHandleToDataSourceIndex(I)).Row.Item("SB_STANJE") = minus
+                            CType(GCSerBr2.DataSource, DataView).Item(gvStavke.ViewRowHandleToDataSourceIndex(I)).Row.Item("SB_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
 
 
                             Nasao = True
@@ -703,11 +701,11 @@ Public Class EvidencijaSerBrPrenosnice
 
 
                                 If String.Compare(gvStavke.GetRowCellValue(I, colSB_CT2), drR("SB_CT"), True) = 0 Then
-                                    minus += gvStavke.GetRowCellValue(I, colSB_STANJE2)
+                                    minus = drR("SB_STANJE") + gvStavke.GetRowCellValue(I, colSB_STANJE2)
                                     gvStavke.SetRowCellValue(I, colSB_STANJE2, minus)
                                     gvStavke.SetRowCellValue(I, colSB_SIFRA2, GVSta.GetFocusedRowCellValue(colRMS_SIFRA))
-                                    CType(GCSerBr2.DataSource, DataView).Table.Rows(gvStavke.ViewRowHandleToDataSourceIndex(I)).Item("SB_STANJE") = minus
-                                    CType(GCSerBr2.DataSource, DataView).Table.Rows(gvStavke.ViewRowHandleToDataSourceIndex(I)).Item("SB_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
+                                    CType(GCSerBr2.DataSource, DataView).Item(gvStavke.ViewRowHandleToDataSourceIndex(I)).Row.Item("SB_STANJE") = minus
+                                    CType(GCSerBr2.DataSource, DataView).Item(gvStavke.ViewRowHandleToDataSourceIndex(I)).Row.Item("SB_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
 
                                     Nasao = True
                                     Exit For
@@ -715,11 +713,11 @@ Public Class EvidencijaSerBrPrenosnice
 
                             Else
 
-                                minus += gvStavke.GetRowCellValue(I, colSB_STANJE2)
+                                minus = drR("SB_STANJE") + gvStavke.GetRowCellValue(I, colSB_STANJE2)
                                 gvStavke.SetRowCellValue(I, colSB_STANJE2, minus)
                                 gvStavke.SetRowCellValue(I, colSB_SIFRA2, GVSta.GetFocusedRowCellValue(colRMS_SIFRA))
-                                CType(GCSerBr2.DataSource, DataView).Table.Rows(gvStavke.ViewRowHandleToDataSourceIndex(I)).Item("SB_STANJE") = minus
-                                CType(GCSerBr2.DataSource, DataView).Table.Rows(gvStavke.ViewRowHandleToDataSourceIndex(I)).Item("SB_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
+                                CType(GCSerBr2.DataSource, DataView).Item(gvStavke.ViewRowHandleToDataSourceIndex(I)).Row.Item("SB_STANJE") = minus
+                                CType(GCSerBr2.DataSource, DataView).Item(gvStavke.ViewRowHandleToDataSourceIndex(I)).Row.Item("SB_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
 
 
                                 Nasao = True
@@ -805,6 +803,7 @@ Public Class EvidencijaSerBrPrenosnice
 
         ' Cap example: 7 entered and 5 missing, so 5 are added.
         If Kolicina > minus Then Kolicina = minus
+        If Not isUlazi AndAlso dodajRowIndex <> -1 AndAlso Kolicina > gvSerBr1.GetRowCellValue(dodajRowIndex, colSB_STANJE) Then Kolicina = gvSerBr1.GetRowCellValue(dodajRowIndex, colSB_STANJE)
 
         Dim I As Integer
         Dim Nasao As Boolean = False
@@ -819,7 +818,7 @@ Public Class EvidencijaSerBrPrenosnice
                     ' ImamoLiKolicine left that row out of its sum, so the cap allows up to its
                     ' old quantity plus whatever is still missing.
                     If isNew Then
-                        minus += gvStavke.GetRowCellValue(I, colSB_STANJE2)
+                        minus = Kolicina + gvStavke.GetRowCellValue(I, colSB_STANJE2)
                     Else
                         minus = Kolicina
                     End If
@@ -827,8 +826,8 @@ Public Class EvidencijaSerBrPrenosnice
                     gvStavke.SetRowCellValue(I, colSB_SIFRA2, GVSta.GetFocusedRowCellValue(colRMS_SIFRA))
 
 
-                    CType(GCSerBr2.DataSource, DataView).Table.Rows(gvStavke.ViewRowHandleToDataSourceIndex(I)).Item("SB_STANJE") = minus
-                    CType(GCSerBr2.DataSource, DataView).Table.Rows(gvStavke.ViewRowHandleToDataSourceIndex(I)).Item("SB_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
+                    CType(GCSerBr2.DataSource, DataView).Item(gvStavke.ViewRowHandleToDataSourceIndex(I)).Row.Item("SB_STANJE") = minus
+                    CType(GCSerBr2.DataSource, DataView).Item(gvStavke.ViewRowHandleToDataSourceIndex(I)).Row.Item("SB_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
 
 
                     Nasao = True
@@ -841,14 +840,14 @@ Public Class EvidencijaSerBrPrenosnice
 
                         If String.Compare(gvStavke.GetRowCellValue(I, colSB_CT2), Garancija, True) = 0 Then
                             If isNew Then
-                                minus += gvStavke.GetRowCellValue(I, colSB_STANJE2)
+                                minus = Kolicina + gvStavke.GetRowCellValue(I, colSB_STANJE2)
                             Else
                                 minus = Kolicina
                             End If
                             gvStavke.SetRowCellValue(I, colSB_STANJE2, minus)
                             gvStavke.SetRowCellValue(I, colSB_SIFRA2, GVSta.GetFocusedRowCellValue(colRMS_SIFRA))
-                            CType(GCSerBr2.DataSource, DataView).Table.Rows(gvStavke.ViewRowHandleToDataSourceIndex(I)).Item("SB_STANJE") = minus
-                            CType(GCSerBr2.DataSource, DataView).Table.Rows(gvStavke.ViewRowHandleToDataSourceIndex(I)).Item("SB_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
+                            CType(GCSerBr2.DataSource, DataView).Item(gvStavke.ViewRowHandleToDataSourceIndex(I)).Row.Item("SB_STANJE") = minus
+                            CType(GCSerBr2.DataSource, DataView).Item(gvStavke.ViewRowHandleToDataSourceIndex(I)).Row.Item("SB_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
 
                             Nasao = True
                             Exit For
@@ -857,14 +856,14 @@ Public Class EvidencijaSerBrPrenosnice
                     Else
 
                         If isNew Then
-                            minus += gvStavke.GetRowCellValue(I, colSB_STANJE2)
+                            minus = Kolicina + gvStavke.GetRowCellValue(I, colSB_STANJE2)
                         Else
                             minus = Kolicina
                         End If
                         gvStavke.SetRowCellValue(I, colSB_STANJE2, minus)
                         gvStavke.SetRowCellValue(I, colSB_SIFRA2, GVSta.GetFocusedRowCellValue(colRMS_SIFRA))
-                        CType(GCSerBr2.DataSource, DataView).Table.Rows(gvStavke.ViewRowHandleToDataSourceIndex(I)).Item("SB_STANJE") = minus
-                        CType(GCSerBr2.DataSource, DataView).Table.Rows(gvStavke.ViewRowHandleToDataSourceIndex(I)).Item("SB_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
+                        CType(GCSerBr2.DataSource, DataView).Item(gvStavke.ViewRowHandleToDataSourceIndex(I)).Row.Item("SB_STANJE") = minus
+                        CType(GCSerBr2.DataSource, DataView).Item(gvStavke.ViewRowHandleToDataSourceIndex(I)).Row.Item("SB_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
 
                         Nasao = True
                         Exit For
@@ -912,7 +911,7 @@ Public Class EvidencijaSerBrPrenosnice
                 Ostatak = gvSerBr1.GetRowCellValue(dodajRowIndex, colSB_STANJE) - Kolicina
                 gvSerBr1.SetRowCellValue(dodajRowIndex, colSB_STANJE, Ostatak)
             Else
-                dtSerBr1.Rows.RemoveAt(gvSerBr1.GetDataSourceRowIndex(dodajRowIndex))
+                dtSerBr1.Rows.Remove(gvSerBr1.GetDataRow(dodajRowIndex))
             End If
 
             '============ 
@@ -983,6 +982,7 @@ Public Class EvidencijaSerBrPrenosnice
             If Not Nasao Then
                 ' ImportRow copies only the columns that dtSerBr1 also has.
                 dtSerBr1.ImportRow(drR)
+                dtSerBr1.Rows(dtSerBr1.Rows.Count - 1)("RMS_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
             End If
         End If
         dtSerBr2.Rows.Remove(drR)
@@ -1069,6 +1069,7 @@ Public Class EvidencijaSerBrPrenosnice
                 Else
                     drN("SB_ROK") = DBNull.Value
                 End If
+                drN("RMS_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
                 dtSerBr1.Rows.Add(drN)
             End If
         End If
@@ -1080,7 +1081,7 @@ Public Class EvidencijaSerBrPrenosnice
             Ostatak = gvSerBr2.GetRowCellValue(vratiRowIndex, colSB_STANJE2) - Kolicina
             gvSerBr2.SetRowCellValue(vratiRowIndex, colSB_STANJE2, Ostatak)
         Else
-            dtSerBr2.Rows.RemoveAt(gvSerBr2.GetDataSourceRowIndex(vratiRowIndex))
+            dtSerBr2.Rows.Remove(gvSerBr2.GetDataRow(vratiRowIndex))
         End If
         '============ 
         dtSerBr2.AcceptChanges()
@@ -1334,24 +1335,24 @@ Public Class EvidencijaSerBrPrenosnice
             Dim strLbl As String
             Dim listaLabela As New List(Of String)
             For I As Short = 0 To labels.Length - 1
-                strLbl = labels(I).ToString.Substring(0, 2)
+                strLbl = labels(I).ToString.Substring(0, Math.Min(2, labels(I).Length))
                 If strLbl = "01" OrElse strLbl = "10" OrElse strLbl = "15" Then
                     listaLabela.Add(labels(I).ToString)
                 End If
             Next
-            If listaLabela.Count > 0 Then
-                ' Sorting puts the kept segments in the order 01, 10, 15, whatever order they were
-                ' scanned in. Index 0 is then the GTIN, 1 the lot and 2 the date, so all three
-                ' must be present for the reads below.
-                listaLabela.Sort()
+            ' Sorting puts the kept segments in the order 01, 10, 15, whatever order they were
+            ' scanned in. Index 0 is then the GTIN, 1 the lot and 2 the date, so all three
+            ' must be present for the reads below.
+            listaLabela.Sort()
+            If listaLabela.Count = 3 AndAlso listaLabela(0).StartsWith("01)") AndAlso listaLabela(1).StartsWith("10)") AndAlso listaLabela(2).StartsWith("15)") Then
                 ' Substring(3) drops the two-digit identifier and its ")". Example: "10)AB12"
                 ' gives "AB12".
                 Dim artikal As String = listaLabela(0).ToString.Substring(3)
                 Dim lotSerbr As String = listaLabela(1).ToString.Substring(3)
                 ' The date segment must be exactly six digits in the pattern yyMMdd, with the
                 ' two-digit year first.
-                Dim rok As Object = DateTime.ParseExact(listaLabela(2).ToString.Substring(3), "yyMMdd", Nothing)
-                If IsDate(rok) Then deRokTrajanja.EditValue = FormatDateTime(rok, DateFormat.ShortDate)
+                Dim rok As Date
+                If DateTime.TryParseExact(listaLabela(2).ToString.Substring(3), "yyMMdd", Nothing, Globalization.DateTimeStyles.None, rok) Then deRokTrajanja.EditValue = FormatDateTime(rok, DateFormat.ShortDate)
                 txtS.Text = lotSerbr
                 ' The article is looked up from the scanned GTIN. The line grid row is focused
                 ' only if that article's code is on this document, and only then is parsiraoSkener
