@@ -32,7 +32,7 @@ Public Class ExOfficeForm
 
     ''' <summary>
     ''' The splitter position from before a panel was opened. LockBasicWindow(0) puts it back;
-    ''' NovoZaglavlje and IzmjeniZaglavlje store it.
+    ''' the methods that open a panel store it.
     ''' </summary>
     Private spPos As Int32
     Private Sub FaktureForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
@@ -244,7 +244,9 @@ Public Class ExOfficeForm
 
             ' Alpha 100 of 255 leaves the default indicator painted above still visible under the
             ' red tint.
-            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), bounds)
+            Using br As New SolidBrush(Color.FromArgb(100, 255, 0, 0))
+                e.Cache.FillRectangle(br, bounds)
+            End Using
 
             ' The border is shrunk by one pixel because DrawRectangle covers width + 1 and height
             ' + 1 pixels. Without this, the right and bottom edges would fall outside the cell.
@@ -397,7 +399,7 @@ Public Class ExOfficeForm
         clZag = New classExOfficeZag
         ' GUIDPRAZAN marks a header that has not been saved yet.
         zagGuid = GUIDPRAZAN
-        deDatum.EditValue = modPomocneFunkcije.FMDT(Now(), DateFormat.ShortDate)
+        deDatNalog.EditValue = modPomocneFunkcije.FMDT(Now(), DateFormat.ShortDate)
         myFazRowIndex = 0
         LockBasicWindow(1)
         txtVN.Focus()
@@ -429,6 +431,7 @@ Public Class ExOfficeForm
         If btnNovaStavka.Enabled Then
             ClearStavke()
             If pritisnutoJeDugme Then
+                spPos = SCC.SplitterPosition
                 LockBasicWindow(2)
                 myFasRowIndex = 0
             End If
@@ -448,6 +451,7 @@ Public Class ExOfficeForm
                 If GVSta.FocusedRowHandle >= 0 Then
                     ClearStavke()
                     LoadStavku()
+                    spPos = SCC.SplitterPosition
                     LockBasicWindow(2)
                     myFasRowIndex = GVSta.FocusedRowHandle
                     isNew = False
