@@ -11,7 +11,7 @@ Public Class ExportToExcelForm
     Friend myFileName As String = "" 'sugerirano ime file-a
     Friend myFormat As String = "xlsx" 'xlsx, xls, csv
     Friend myFormatCSVDelimiter As String = ";" 'ako je csv, default ";"
-    Friend myFormatCSVEncoding As System.Text.Encoding = System.Text.Encoding.ASCII 'ako je csv
+    Friend myFormatCSVEncoding As System.Text.Encoding = System.Text.Encoding.UTF8 'ako je csv
     Friend myAddHeaders As Boolean = True 'default True
     Friend myErr As String = ""
     Friend myIsInjectMode As Boolean = False
