@@ -9,7 +9,7 @@ Public Class ExportToPDFCommandHandler
             ' later exports from it.
             control.PrintingSystem.ExportOptions.PrintPreview.ShowOptionsBeforeExport = False
             control.PrintingSystem.ExportOptions.PrintPreview.SaveMode = SaveMode.UsingDefaultPath
-            handled = True
+            handled = False
         End If
     End Sub
 
