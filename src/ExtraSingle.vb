@@ -256,9 +256,11 @@ Public Class ExtraSingle
             End If
         Catch ex As Net.WebException
             GlobalServiceMessage("PosjeteSingleWin-LoadFields", ex.ToString)
+            proxy.Abort()
             Return ""
         Catch ex As Exception
             WarningMessage(ex.ToString)
+            proxy.Abort()
             Return ""
         End Try
 
@@ -507,13 +509,18 @@ Public Class ExtraSingle
             proxy.Close()
             If ErrMsg <> "" Then
                 WarningMessage(ErrMsg)
+                clsArt.Dispose()
                 Exit Sub
             End If
         Catch ex As Net.WebException
             GlobalServiceMessage("HotelZurnalForm-Snimi", ex.ToString)
+            proxy.Abort()
+            clsArt.Dispose()
             Exit Sub
         Catch ex As Exception
             WarningMessage(ex.ToString)
+            proxy.Abort()
+            clsArt.Dispose()
             Exit Sub
         End Try
 
