@@ -445,7 +445,7 @@ Public Class FUCjenovnikForm
         If GView.RowCount = 0 Then Exit Sub
 
         If Not ceViseStavki.Checked Then
-            If GView.FocusedRowHandle <> GridControl.InvalidRowHandle Then
+            If GView.FocusedRowHandle >= 0 Then
                 If _SetArtikalCallback IsNot Nothing Then
                     Dim ArtSifra As String
                     Dim ArtNaziv As String = GView.GetRowCellValue(GView.FocusedRowHandle, colART_NAZIV).ToString
@@ -528,6 +528,7 @@ Public Class FUCjenovnikForm
             If GView.FocusedRowHandle < 0 Then Exit Sub
 
             ClearFields()
+            bSlikaPromjenjena = False
 
             Dim tmpSifra As String = CStr(GView.GetRowCellValue(GView.FocusedRowHandle, colART_SIFRA))
 
@@ -620,7 +621,7 @@ Public Class FUCjenovnikForm
         Dim brikazafirmu As TextBrick
         brikazafirmu = e.Graph.DrawString(GetFirma.FirmaIme, Color.Black, New RectangleF(0, 0, 150, 25), BorderSide.None)
         brikazafirmu.Font = New Font("Tahoma", 8.25, FontStyle.Regular)        'arial/tahoma
-        textBrick1.StringFormat = New BrickStringFormat(StringAlignment.Near)
+        brikazafirmu.StringFormat = New BrickStringFormat(StringAlignment.Near)
     End Sub
     ''' <summary>
     ''' gYesNo = 0 is the No answer. After a delete, focus moves to the previous row; the first row
@@ -771,14 +772,15 @@ Public Class FUCjenovnikForm
                     ' The service gets 750 ms before the cache reload is queued.
                     Thread.Sleep(750)
                     ThreadPool.QueueUserWorkItem(New WaitCallback(AddressOf classArtikal.QueueArtikli), 1)
+                    OKMessage("Novi šifrarnik uspješno importovan !")
                 End If
             Catch ex As Exception
+                myService.Abort()
                 WarningMessage(ex.Message)
             Finally
                 ds.Dispose()
             End Try
             SetHourGlass(False)
-            OKMessage("Novi šifrarnik uspješno importovan !")
         End If
     End Sub
 
@@ -845,6 +847,7 @@ Public Class FUCjenovnikForm
         Dim ms As New MemoryStream
         Dim poruka As String = ""
         Dim ctrlFokus As Control = Nothing
+        txtSifra.Text = txtSifra.Text.Trim.ToUpper
         If txtSifra.Text = "" Then
             poruka = LR(176, -1) & vbNewLine
             poruka &= " - " & lblSifra.Text & vbNewLine
@@ -928,7 +931,8 @@ Public Class FUCjenovnikForm
                 Else
                     LargerImage.Save(ms, System.Drawing.Imaging.ImageFormat.Png)
                 End If
-                Buffer_L = ms.GetBuffer
+                Buffer_L = ms.ToArray
+                fullSize_Image.Dispose()
                 ms.Close()
                 ms.Dispose()
             Else
@@ -943,7 +947,8 @@ Public Class FUCjenovnikForm
                 Else
                     LargerImage.Save(ms, System.Drawing.Imaging.ImageFormat.Png)
                 End If
-                Buffer_L = ms.GetBuffer
+                Buffer_L = ms.ToArray
+                fullSize_Image.Dispose()
                 ms.Close()
                 ms.Dispose()
             End If
@@ -960,7 +965,8 @@ Public Class FUCjenovnikForm
             Else
                 LargerImage.Save(ms, System.Drawing.Imaging.ImageFormat.Png)
             End If
-            Buffer = ms.GetBuffer
+            Buffer = ms.ToArray
+            fullSize_Image.Dispose()
             ms.Close()
             ms.Dispose()
 
@@ -977,7 +983,8 @@ Public Class FUCjenovnikForm
             Else
                 LargerImage.Save(ms, System.Drawing.Imaging.ImageFormat.Png)
             End If
-            Buffer_TS = ms.GetBuffer
+            Buffer_TS = ms.ToArray
+            fullSize_Image.Dispose()
             ms.Close()
             ms.Dispose()
 
@@ -1211,8 +1218,10 @@ Public Class FUCjenovnikForm
         End If
         imgArtikal.Properties.NullText = LR(2073, -1)
 
-        If RefreshSlikaThread.IsAlive Then RefreshSlikaThread.Abort()
-        bSlikaPromjenjena = False
+        If RetSifra = _retSifra Then
+            If RefreshSlikaThread.IsAlive Then RefreshSlikaThread.Abort()
+            bSlikaPromjenjena = False
+        End If
     End Sub
 
     Private Sub imgArtikal_ImageChanged(sender As Object, e As EventArgs) Handles imgArtikal.ImageChanged
@@ -1244,6 +1253,7 @@ Public Class FUCjenovnikForm
                     lbnKontoPrihoda.Text = ""
                 End If
                 myForm.Close()
+                myForm.Dispose()
             End If
             cKonto.Dispose()
         Else
@@ -1313,6 +1323,7 @@ Public Class FUCjenovnikForm
     Private Sub btnPrenos_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnPrenos.Click
         SetHourGlass(True)
         Prenesi()
+        SetHourGlass(False)
     End Sub
     Private Sub btnZamjenaSifre_Click(sender As Object, e As EventArgs) Handles btnZamjenaSifre.Click
         Dim myPrijenosForm As New PrijenosGrupeForm
