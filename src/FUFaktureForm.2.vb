@@ -412,11 +412,12 @@ Partial Public Class FUFaktureForm
             myForm.myPartner = Me.GVZag.GetFocusedRowCellValue(colKUPACID)
             myForm.myDTStavke = Me.GCSta.DataSource
             ' The print form can hand back a BF value for the header grid.
-            myForm.SetBFCallback = New SetNapomeneDelegat(AddressOf BFCallback)
+            Dim printZagID As Object = GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colID)
+            myForm.SetBFCallback = New SetNapomeneDelegat(Sub(BF As String) PostaviBF(printZagID, BF))
 
             myForm.Owner = Me
             ' The print form is not modal, so the header focus can change while it is open.
-            ' BFCallback writes to whichever row is focused when it runs.
+            ' The BF value is written to the row of the printed invoice, found by its ID.
             myForm.Show()
         End If
     End Sub
@@ -430,9 +431,11 @@ Partial Public Class FUFaktureForm
             xSort += "," + xOvajSort
         End If
     End Sub
-    Private Sub BFCallback(ByVal BF As String)
-        ' Writes to the currently focused header row, not to the invoice that was printed.
-        GVZag.SetFocusedRowCellValue(colBF, BF)
+    Private Sub PostaviBF(ByVal zagIDValue As Object, ByVal BF As String)
+        Dim rowHandle As Integer = GVZag.LocateByValue(0, colID, zagIDValue)
+        If rowHandle >= 0 Then
+            GVZag.SetRowCellValue(rowHandle, colBF, BF)
+        End If
     End Sub
 
     Private Sub Popis()
