@@ -173,6 +173,7 @@ Partial Public Class FUFaktureForm
                     lbnKontoPar.Text = ""
                 End If
                 frm.Close()
+                frm.Dispose()
             End If
             cKonto.Dispose()
         Else
@@ -221,6 +222,7 @@ Partial Public Class FUFaktureForm
                     lbnObrJed.Text = ""
                 End If
                 frm.Close()
+                frm.Dispose()
             End If
         Else
             lbnObrJed.Text = ""
@@ -313,7 +315,7 @@ Partial Public Class FUFaktureForm
             frm.SetPartnerPuniCallBack = New SetPartnerPuniDelegat(AddressOf PartnerPuniCallBack)
             frm.PosiljalacVrijednost = ctl.Text
 
-            If frm.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
+            If frm.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK AndAlso txtKupac.Text <> "" Then
                 cPartner = New classPartneri(txtKupac.Text)
             Else
                 ctl.Text = ""
@@ -323,6 +325,7 @@ Partial Public Class FUFaktureForm
                 KupacLostFocus = False
             End If
             frm.Close()
+            frm.Dispose()
         End If
 
         If KupacLostFocus Then
@@ -601,8 +604,10 @@ Partial Public Class FUFaktureForm
 
                     lblSifra.Text = LR(181)
 
-                    c.EditValue = cArtikal.Sifra
-                    lbnSifra.Text = cArtikal.Naziv & " (" & cArtikal.JM & ")" & " - " & "#" & cArtikal.GrupaNaziv & "#"
+                    If Not e.Cancel Then
+                        c.EditValue = cArtikal.Sifra
+                        lbnSifra.Text = cArtikal.Naziv & " (" & cArtikal.JM & ")" & " - " & "#" & cArtikal.GrupaNaziv & "#"
+                    End If
                 End If
                 cArtikal.Dispose()
             End If
