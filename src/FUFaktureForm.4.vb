@@ -67,7 +67,8 @@ Partial Public Class FUFaktureForm
         info.P03_RMS_SIFRA = txtSifra.Text
         ' The info lookup runs off the UI thread. Its result arrives through
         ' PrikaziInfoProdajaArtiklaCallBack.
-        artikalInfoThread = New Thread(Sub() info.Artikal_FaktProdajaInfoAsync(CStr(GVZag.GetFocusedRowCellValue(colKUPACID)), 1))
+        Dim kupacId As String = CStr(GVZag.GetFocusedRowCellValue(colKUPACID))
+        artikalInfoThread = New Thread(Sub() info.Artikal_FaktProdajaInfoAsync(kupacId, 1))
         ' A background thread does not keep the process alive after the form closes.
         artikalInfoThread.IsBackground = True
         artikalInfoThread.Name = "InfoArtikla"
@@ -77,7 +78,6 @@ Partial Public Class FUFaktureForm
     End Sub
 
     Public Sub PrikaziInfoProdajaArtiklaCallBack(xDT As DataTable, ByVal msg As String)
-        artikalInfoThread.Abort()
         lblInfoFaktura.Text = msg
         Exit Sub
     End Sub
@@ -222,6 +222,7 @@ Partial Public Class FUFaktureForm
         ' isLoading keeps the change handlers quiet while the headers reload.
         isLoading = True
         PopulateGridZaglavlja()
+        isLoading = False
     End Sub
 
     Private Sub PopulateCallBack(ByVal lokalniid As Integer)
