@@ -65,6 +65,7 @@ Public Class FUKopiranjePredracuna
                 Exit Sub
             End If
         Catch ex As Exception
+            ws.Abort()
             GlobalServiceMessage("FUKopiranjePredracuna-PopulateGRID", ex.ToString)
             Exit Sub
         End Try
@@ -138,6 +139,7 @@ Public Class FUKopiranjePredracuna
                 Exit Sub
             End If
         Catch ex As Exception
+            ws.Abort()
             GlobalServiceMessage("FUKopiranjePredracuna-Kreiraj", ex.ToString)
             Exit Sub
         End Try
