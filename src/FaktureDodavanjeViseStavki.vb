@@ -139,6 +139,8 @@ Public Class FaktureDodavanjeViseStavki
 				modPomocneFunkcije.SetHourGlass(False)
 				modPomocneFunkcije.GlobalServiceMessage("NarKupDodavanjeViseStavki_Simple", ex.ToString)
 				Return
+			Finally
+				If mywserv.State = ServiceModel.CommunicationState.Faulted Then mywserv.Abort() Else mywserv.Close()
 			End Try
 
 		Else
@@ -167,6 +169,8 @@ Public Class FaktureDodavanjeViseStavki
 				modPomocneFunkcije.SetHourGlass(False)
 				modPomocneFunkcije.GlobalServiceMessage("FaktureDodavanjeViseStavki_Simple", ex.ToString)
 				Return
+			Finally
+				If mywserv.State = ServiceModel.CommunicationState.Faulted Then mywserv.Abort() Else mywserv.Close()
 			End Try
         End If
 		' Reached only after an empty service result.
@@ -185,6 +189,15 @@ Public Class FaktureDodavanjeViseStavki
 			If myKol = 0 Then GV.SetRowCellValue(rh, colKOLICINA, FormatNumber(1, 2, , , ))
         ElseIf e.Action = System.ComponentModel.CollectionChangeAction.Remove Then
             GV.SetRowCellValue(rh, colKOLICINA, FormatNumber(0, 2, , , ))
+        ElseIf e.Action = System.ComponentModel.CollectionChangeAction.Refresh Then
+            For i As Integer = 0 To GV.DataRowCount - 1
+                Dim myRowKol As Decimal = GV.GetRowCellValue(i, colKOLICINA)
+                If GV.IsRowSelected(i) Then
+                    If myRowKol = 0 Then GV.SetRowCellValue(i, colKOLICINA, FormatNumber(1, 2, , , ))
+                ElseIf GV.SelectedRowsCount = 0 Then
+                    GV.SetRowCellValue(i, colKOLICINA, FormatNumber(0, 2, , , ))
+                End If
+            Next
         End If
     End Sub
 End Class
