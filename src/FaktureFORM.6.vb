@@ -433,7 +433,7 @@ Partial Public Class FaktureForm
             End If
             Dim dtP As New DataTable("NP")
             If dtNP.Rows.Count = 0 Then
-                dtP = classNaciniPlacanja.VratiDefaultNacinPlacanja(VrsteSkladista.VeleprodajnoSkladiste)
+                dtP = classNaciniPlacanja.VratiDefaultNacinPlacanja(VrstaSkladista)
             Else
                 dtP = CType(GVNacinPlacanja.DataSource, DataView).ToTable
             End If
