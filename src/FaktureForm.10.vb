@@ -441,7 +441,7 @@ Partial Public Class FaktureForm
         zagDataTable1.AcceptChanges()
         staDataTable1.AcceptChanges()
 
-        If VrstaSkladista = VrsteDokumenata.MaloprodajneFakture Or VrstaSkladista = VrsteDokumenata.ProizvodneFakture Or VrstaSkladista = VrsteDokumenata.VeleprodajneFakture Then
+        If vrstaDokumenta = VrsteDokumenata.MaloprodajneFakture Or vrstaDokumenta = VrsteDokumenata.ProizvodneFakture Or vrstaDokumenta = VrsteDokumenata.VeleprodajneFakture Then
             ' A podvd of "Normalna faktura" is sent as "0", and anything else as "1".
             If zagDataTable1.Rows(0)("podvd") = "Normalna faktura" Then
                 zagDataTable1.Rows(0)("podvd") = "0"
