@@ -441,7 +441,9 @@ Partial Public Class FaktureForm
                 If String.IsNullOrWhiteSpace(txtKupac.Text) Then
                     txtKupac.Text = txtPrimalac.Text
                 End If
+                Dim cPartnerPrimaoca As classPartneri = cPartner
                 KupacLostFocus(True, txtKupac)
+                cPartner = cPartnerPrimaoca
             End If
         End If
         cPartner.Dispose()
@@ -550,9 +552,10 @@ Partial Public Class FaktureForm
                 Else
                     txt.Text = ""
                     lbnKontoPar.Text = ""
-                    e.Cancel = True
+                    If e IsNot Nothing Then e.Cancel = True
                 End If
                 form.Close()
+                form.Dispose()
             End If
             cKonto.Dispose()
         End If
