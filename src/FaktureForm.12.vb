@@ -255,9 +255,10 @@ Partial Public Class FaktureForm
                 partnForm.SetPartnerPuniCallBack = AddressOf PartnerPuniCallBack
                 partnForm.PosiljalacVrijednost = ctl.Text
                 Dim result As DialogResult = partnForm.ShowDialog(Me)
-                If result = DialogResult.OK Then
+                If result = DialogResult.OK AndAlso txtKupac.Text <> "" Then
                     ' Reloads the partner from the code the callback wrote, so the due date and
                     ' account below use the chosen partner.
+                    cPartner.Dispose()
                     cPartner = New classPartneri(txtKupac.Text)
                 Else
                     ctl.Text = ""
@@ -394,7 +395,9 @@ Partial Public Class FaktureForm
                 End If
                 ' True keeps the unit set from the recipient from being replaced by the customer's
                 ' own.
+                Dim cPartnerPrimaoca As classPartneri = cPartner
                 KupacLostFocus(True, txtKupac)
+                cPartner = cPartnerPrimaoca
             End If
         End If
         cPartner.Dispose()
