@@ -622,7 +622,7 @@ Partial Public Class FaktureForm
                 txtPopustRacunica.Properties.Appearance.Options.UseFont = True
                 txtPopustRacunica.Size = New System.Drawing.Size(txtPopustRacunica.Width, 26)
 
-                lblPopustRacunica.AppearanceItemCaption.Font = New Font("Tahoma", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(238, Byte))
+                lblPopustRacunica.AppearanceItemCaption.Font = New Font("Tahoma", 12.0!, FontStyle.Regular, GraphicsUnit.Point, CType(238, Byte))
                 lblPopustRacunica.AppearanceItemCaption.Options.UseFont = True
                 lblPopustRacunica.Size = New System.Drawing.Size(lblPopustRacunica.Size.Width, 30)
                 lblPopustRacunica.TextSize = New System.Drawing.Size(lblPopustRacunica.TextSize.Width, 19)
