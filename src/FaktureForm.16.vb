@@ -45,8 +45,8 @@ Partial Public Class FaktureForm
         dt.AcceptChanges()
 
         Dim dtRow As DataRow
-        ' The numbers 0 to RowCount - 1 are passed to GetRowCellValue as row handles.
-        For intI = 0 To GVZag.RowCount - 1
+        ' The data row handles 0 to DataRowCount - 1; group rows have negative handles and are not in this range.
+        For intI = 0 To GVZag.DataRowCount - 1
             ' NullToPrazno comes before Trim so that a row with no customer is skipped instead of
             ' failing.
             If modPomocneFunkcije.NullToPrazno(GVZag.GetRowCellValue(intI, colRMZ_PARTNER)).Trim <> "" Then
@@ -281,6 +281,7 @@ Partial Public Class FaktureForm
                 lbnGrupa.Text = String.Empty
                 lbnLokacija.Text = String.Empty
                 e.Cancel = True
+                Exit Sub
               End If
             End If
           End If
