@@ -67,8 +67,8 @@ Partial Public Class FaktureForm
                 retval = InputBox("Izmjenite postojeću oznaku", "lorneTra-EDI", oznaka)
             End If
 
-            ' InputBox returns an empty string on Cancel, so cancelling writes an empty mark and
-            ' clears the existing one.
+            ' InputBox returns an empty string on Cancel, so an empty result leaves the mark as it is.
+            If String.IsNullOrEmpty(retval) Then Exit Sub
             retval = NullToPrazno(retval).Trim
             classServisiRM.Oznaka_UpisNaPostojeciDokument(GVZag.GetFocusedRowCellValue(colRMZ_ID), retval)
             ' Only the grid cell is updated, so the header grid need not be reloaded.
