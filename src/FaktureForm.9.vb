@@ -537,7 +537,7 @@ Partial Public Class FaktureForm
                 ' Joins the IDs of every row the view currently holds into one comma-separated
                 ' list in view order. For example, IDs 5, 8 and 13 become "5,8,13". An empty view
                 ' passes an empty string.
-                For i As Integer = 0 To GVZag.RowCount - 1
+                For i As Integer = 0 To GVZag.DataRowCount - 1
                     If i = 0 Then
                         tmpStr = GVZag.GetRowCellValue(i, colRMZ_ID)
                     Else
