@@ -68,9 +68,11 @@ Public Class FaktureGlobaliPopustForm
                     Exit Sub
                 End If
             Catch ex As WebException
+                CloudServiceRM.Abort()
                 GlobalWebServiceMessage()
                 Exit Sub
             Catch ex As Exception
+                CloudServiceRM.Abort()
                 GlobalServiceMessage("FaktureGlobaliPopustForm_Kreiraj", ex.ToString)
                 Exit Sub
             End Try
