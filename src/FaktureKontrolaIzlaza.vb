@@ -168,6 +168,7 @@ Public Class FaktureKontrolaIzlaza
     Private Sub ClearSta()
         txtSifraBarkod.Text = String.Empty
         ceKolicina.Value = FMDec(0, gK)
+        myRowHandle = -1
     End Sub
 
     Private Function PodesiDugmeKontrola() As Boolean
