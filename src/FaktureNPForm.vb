@@ -93,6 +93,7 @@ Public Class FaktureNPForm
             ' whatever it showed before.
             If strError <> "" Then
                 GlobalServiceMessage("FaktureNPForm-PopulateNalozi", "Service:" & strError)
+                vCloudRMServisiClient.Abort()
                 Exit Sub
             Else
                 vCloudRMServisiClient.Close()
@@ -100,6 +101,7 @@ Public Class FaktureNPForm
 
         Catch ex As Exception
             GlobalServiceMessage("FaktureNPForm-PopulateNalozi", "Local:" & ex.Message & strError)
+            vCloudRMServisiClient.Abort()
             Exit Sub
         End Try
 
@@ -144,6 +146,7 @@ Public Class FaktureNPForm
 
             If strError <> "" Then
                 GlobalServiceMessage("FaktureNPForm-PopulateGrid", "Service:" & strError)
+                vCloudRMServisiClient.Abort()
                 Exit Sub
             Else
                 vCloudRMServisiClient.Close()
@@ -151,6 +154,7 @@ Public Class FaktureNPForm
 
         Catch ex As Exception
             GlobalServiceMessage("FaktureNPForm-PopulateGrid", "Local:" & ex.Message)
+            vCloudRMServisiClient.Abort()
             Exit Sub
         End Try
 
@@ -304,6 +308,7 @@ Public Class FaktureNPForm
             If strError <> "" Then
 
                 GlobalServiceMessage("FaktureNPForm-Snimi_NP", "Service:" & strError)
+                vCloudRMServisiClient.Abort()
 
                 Exit Sub
 
@@ -317,6 +322,7 @@ Public Class FaktureNPForm
         Catch ex As Exception
 
             GlobalServiceMessage("FaktureNPForm-Snimi_NP", "Local:" & ex.Message)
+            vCloudRMServisiClient.Abort()
 
             Exit Sub
 
@@ -359,6 +365,7 @@ Public Class FaktureNPForm
 
             If strError <> "" Then
                 GlobalServiceMessage("FaktureNPForm_Knjizi", "Service:" & strError)
+                vCloudRMServisiClient.Abort()
                 Exit Sub
             Else
                 vCloudRMServisiClient.Close()
@@ -366,6 +373,7 @@ Public Class FaktureNPForm
 
         Catch ex As Exception
             GlobalServiceMessage("FaktureNPForm_Knjizi", "Local:" & ex.ToString)
+            vCloudRMServisiClient.Abort()
             Exit Sub
         End Try
 
