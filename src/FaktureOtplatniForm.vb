@@ -130,6 +130,7 @@ Public Class FaktureOtplatniForm
             GControl.DataSource = myDataSet.Tables(0)
 
         Catch ex As Exception
+            cloudR.Abort()
             WarningMessage(ex.Message)
         End Try
 
@@ -270,6 +271,7 @@ Public Class FaktureOtplatniForm
                 Exit Sub
             End If
         Catch ex As Exception
+            cloudR.Abort()
             WarningMessage(ex.Message)
             Exit Sub
         End Try
@@ -296,6 +298,7 @@ Public Class FaktureOtplatniForm
                     Exit Sub
                 End If
             Catch ex As Exception
+                cloudR.Abort()
                 WarningMessage(ex.Message)
                 Exit Sub
             End Try
