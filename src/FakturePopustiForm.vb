@@ -94,6 +94,12 @@ Public Class FakturePopustiForm
         Dim popustiOpis As String = String.Empty
         Dim popusti As String = String.Empty
 
+        ' A name cannot hold the "+" that separates the stored parts, so it becomes a space.
+        txtPopust1.Text = txtPopust1.Text.Replace("+", " ")
+        txtPopust2.Text = txtPopust2.Text.Replace("+", " ")
+        txtPopust3.Text = txtPopust3.Text.Replace("+", " ")
+        txtPopust4.Text = txtPopust4.Text.Replace("+", " ")
+
         ' A blank or whitespace-only name with a non-zero amount becomes "Osnovni". This must run
         ' before the "Ne" step below, which only checks for empty text.
         If String.IsNullOrWhiteSpace(txtPopust1.Text) AndAlso cePopust1.EditValue <> 0D Then
