@@ -64,7 +64,11 @@ Public Class FakturePredacuniKontrola
             ds = DBService.FakturePredracuni_PopulateFakture(gFirmaGUID, CStr(obrnuto))
             DBService.Close()
         Catch ex As Exception
+            DBService.Abort()
             GlobalServiceMessage("FakturePredacuniKontrola-PopulateFakture", ex.ToString)
+            ds.Dispose()
+            SetHourGlass(False)
+            Exit Sub
         End Try
 
         GCFAZ.DataSource = ds.Tables(0)
@@ -100,7 +104,11 @@ Public Class FakturePredacuniKontrola
             ds = DBService.FakturePredracuni_PopulatePredracuni(gFirmaGUID, CStr(obrnuto))
             DBService.Close()
         Catch ex As Exception
+            DBService.Abort()
             GlobalServiceMessage("FakturePredacuniKontrola-PopulatePredracuni", ex.ToString)
+            ds.Dispose()
+            SetHourGlass(False)
+            Exit Sub
         End Try
 
         GCPRED.DataSource = ds.Tables(0)
