@@ -259,7 +259,9 @@ Public Class FaktureSCHForm
 
                 struct_daymap = DnevnoPonavljanje.RecurrenceInfo.Periodicity
                 If Fix(DnevnoPonavljanje.RecurrenceInfo.WeekDays) = 62 Then
-                    struct_daymap = 1
+                    struct_period = 8
+                    struct_daymap = 62
+                    struct_month = 1
                 End If
 
             Case 1
@@ -352,7 +354,7 @@ Public Class FaktureSCHForm
         clFaktsch.Save(currEndDatum)
 
         'BAD WAY
-        If Not _SetEnabledCallback Is Nothing Then
+        If Not _SetEnabledCallback Is Nothing AndAlso String.IsNullOrWhiteSpace(currEndDatum) Then
             _SetEnabledCallback.Invoke(sched_enabled)
         End If
 
