@@ -200,13 +200,13 @@ Public Class FaktureSCHPregledForm
                     cRMZ.P01_RMZ_ID = lNewID
                     ' Leaving here keeps the invoices already reversed in earlier passes, and the
                     ' dialog stays open without OK.
-                    If Not String.IsNullOrWhiteSpace(sWarnMsg) Then modPomocneFunkcije.WarningMessage(sWarnMsg) : Exit Sub
+                    If Not String.IsNullOrWhiteSpace(sWarnMsg) Then modPomocneFunkcije.WarningMessage(sWarnMsg) : cRMZ.Dispose() : Exit Sub
                     '+++++++++++++++++++++++++++++++++++++++++++++++++++++++++++
                     'promeni stavke RMSta da imaju dpToleranca
                     Dim cRMS As New classRMSnimiStaAsync
                     '+++++++++++++++++++++++++++++++++++++++++++++++++++++++++++
                     sWarnMsg = cRMS.SnimiStaPrekoCopy(lPOvID, lNewID, decM)
-                    If Not String.IsNullOrWhiteSpace(sWarnMsg) Then modPomocneFunkcije.WarningMessage(sWarnMsg) : Exit Sub
+                    If Not String.IsNullOrWhiteSpace(sWarnMsg) Then modPomocneFunkcije.WarningMessage(sWarnMsg) : cRMZ.Dispose() : Exit Sub
                     '+++++++++++++++++++++++++++++++++++++++++++++++++++++++++++
                     'postavlja da je avans storniran na originalnom dovoljnici i prebacuje avans u kolonu kao vrati za dato vristo avansa
                     If Me._SetPovratnaAvansna IsNot Nothing Then Me._SetPovratnaAvansna.Invoke(cRMZ)
