@@ -556,7 +556,7 @@ Partial Public Class FaktureSchedule
                 txtPopustRacunica.Properties.Appearance.Font = New Font("Tahoma", 12, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
                 txtPopustRacunica.Properties.Appearance.Options.UseFont = True
                 txtPopustRacunica.Size = New System.Drawing.Size(txtPopustRacunica.Width, 26)
-                lblPopustRacunica.AppearanceItemCaption.Font = New Font("Tahoma", 9.75, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+                lblPopustRacunica.AppearanceItemCaption.Font = New Font("Tahoma", 12, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
                 lblPopustRacunica.AppearanceItemCaption.Options.UseFont = True
                 lblPopustRacunica.Size = New System.Drawing.Size(lblPopustRacunica.Size.Width, 30)
                 lblPopustRacunica.TextSize = New System.Drawing.Size(lblPopustRacunica.TextSize.Width, 19)
