@@ -328,7 +328,7 @@ Partial Class FaktureSchedule
         Me.colRMZ_VRIJEME.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
         Me.colRMZ_VRIJEME.AppearanceHeader.Options.UseTextOptions = True
         Me.colRMZ_VRIJEME.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.colRMZ_VRIJEME.DisplayFormat.FormatString = "hh:mm:ss"
+        Me.colRMZ_VRIJEME.DisplayFormat.FormatString = "HH:mm:ss"
         Me.colRMZ_VRIJEME.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.colRMZ_VRIJEME.FieldName = "RMZ_VRIJEME"
         Me.colRMZ_VRIJEME.Name = "colRMZ_VRIJEME"
