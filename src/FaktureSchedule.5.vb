@@ -242,10 +242,12 @@ Partial Public Class FaktureSchedule
                     RepeatEach = DnevnoPonavljanje.RecurrenceInfo.Periodicity
                     Dim DayContant As Integer = Fix(DnevnoPonavljanje.RecurrenceInfo.WeekDays)
                     sOpisIzvrsavanja = "Every " & RepeatEach & " day(s)"
-                    ' 62 is the WeekDays value this form treats as "Every weekday". The step then
-                    ' becomes 1, whatever periodicity was entered.
+                    ' 62 is the WeekDays value this form treats as "Every weekday". The run then
+                    ' goes out as weekly on those days, every week, whatever periodicity was entered.
                     If DayContant = 62 Then  'check per day per week
-                        RepeatEach = 1
+                        RepeatType = 8
+                        RepeatEach = DayContant
+                        sch_step = 1
                         sOpisIzvrsavanja = "Every weekday"
                     End If
                 Case 1    'sedmicno
