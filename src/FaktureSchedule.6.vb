@@ -435,9 +435,10 @@ Partial Public Class FaktureSchedule
                 If frmOdabirKonta.ShowDialog(Me) <> System.Windows.Forms.DialogResult.OK Then
                     txt.Text = ""
                     lbnKontoPar.Text = ""
-                    e.Cancel = True
+                    If e IsNot Nothing Then e.Cancel = True
                 End If
                 frmOdabirKonta.Close()
+                frmOdabirKonta.Dispose()
             End If
             cKonto.Dispose()
         Else
