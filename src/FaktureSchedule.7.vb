@@ -125,13 +125,14 @@ Partial Public Class FaktureSchedule
 
             Partner.SetPartnerPuniCallBack = New SetPartnerPuniDelegat(AddressOf PartnerPuniCallBack)
             Partner.PosiljalacVrijednost = ctl.Text
-            If Partner.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then
+            If Partner.ShowDialog(Me) <> Windows.Forms.DialogResult.OK OrElse Me.txtKupac.Text = "" Then
                 ctl.Text = ""
                 Me.lbnKupac.Text = ""
                 ret = False
             Else
                 ' Reloads from txtKupac.Text, so the steps below work on the picked customer and
                 ' not on the text that did not match.
+                Me.cPartner.Dispose()
                 Me.cPartner = New classPartneri(Me.txtKupac.Text)
             End If
             Partner.Close()
@@ -229,7 +230,9 @@ Partial Public Class FaktureSchedule
                 Me.txtKupac.Text = Me.cPartner.CentralaKupca
                 If String.IsNullOrWhiteSpace(txtObrJed.Text) Then Me.txtObrJed.Text = Me.cPartner.ObrJed
                 If String.IsNullOrWhiteSpace(Me.txtKupac.Text) Then Me.txtKupac.Text = Me.txtPrimalac.Text
+                Me.cPartner.Dispose()
                 Me.KupacLostFocus(True, Me.txtKupac)
+                Return ret
             End If
         End If
         Me.cPartner.Dispose()
