@@ -415,6 +415,7 @@ Partial Public Class FaktureSchedule
                 lbnGrupa.Text = String.Empty
                 lbnLokacija.Text = String.Empty
                 e.Cancel = True
+                Exit Sub
               End If
             End If
           End If
