@@ -115,6 +115,13 @@ Public Class FaktureSplitForm
             End If
         Next
 
+        If Istaline = "" Then
+            WarningMessage(String.Format("{0} - {1}", LR(175, -1), Text))
+            GCSta.Focus()
+            GCSta.Select()
+            Return
+        End If
+
         ' Sends the RMS_ID values of the checked rows as one comma-separated list in grid order,
         ' e.g. checked rows with ids 12 and 15 give "12,15".
         NewFakID = classRMZag.CijepanjeDokumenta(MyZagID, Istaline)
