@@ -388,18 +388,24 @@ Public Class FiskalnePostavkeForm
             ms = cTring.Inicijalizacija()
             cTring.PosaljiServeru(ms, sErr)
             If Not String.IsNullOrEmpty(sErr) Then
+                If ms IsNot Nothing Then ms.Dispose()
                 ms = cTring.Inicijalizacija2()
                 cTring.PosaljiServeru(ms, sErr)
                 If Not String.IsNullOrEmpty(sErr) Then
                     WarningMessage("Došlo je do greške prilikom inicijalizacije Tring uređaja!" & vbNewLine & sErr)
+                    If ms IsNot Nothing Then ms.Dispose()
+                    cTring.Dispose()
                     Exit Sub
                 End If
             End If
+            If ms IsNot Nothing Then ms.Dispose()
             ' The basic info request is sent only after an init call has succeeded. Its error text
             ' is not examined.
             ms = cTring.osnovneinformacije()
             cTring.PosaljiServeru(ms, sErr)
+            If ms IsNot Nothing Then ms.Dispose()
         End If
+        cTring.Dispose()
     End Sub
 
     Private Sub PeriodicniIzvjestaj_TRING()
@@ -530,13 +536,13 @@ Public Class FiskalnePostavkeForm
             Case 0  'Fiskalni racun
                 If String.IsNullOrEmpty(txtBroj.Text) Then
                     WarningMessage("Unesite broj Fiskalnog računa (BF) za koji želite štampati duplikat!")
-                    Exit Sub
+                    Exit Select
                 Else    'provjeri da li je komanda online
                     Select Case rgPrinteri.EditValue
                         Case 0  'Tring
                             If gTRINGSign = "" Then
                                 WarningMessage("Prvo snimite postavke printera. Zatvorite ovaj prozor pa pokušajte ponovo.")
-                                Exit Sub
+                                Exit Select
                             End If
                             ms = cTring.StampatiDuplikatFiskalnogRacuna30(txtBroj.Text)
                             cTring.PosaljiServeru(ms, sErr)
@@ -549,10 +555,17 @@ Public Class FiskalnePostavkeForm
                             cPeldetix.DuplikatRacun(txtBroj.Text)
                             cPeldetix.Dispose()
                         Case 2  'NSC
+                            Dim nBrojBF As Integer
+                            Try
+                                nBrojBF = CInt(txtBroj.Text)
+                            Catch ex As Exception
+                                WarningMessage("Unesite broj Fiskalnog računa (BF) za koji želite štampati duplikat!")
+                                Exit Select
+                            End Try
                             cNSC = New classNSCtxt
                             ' CInt needs txtBroj to hold numeric text. The Tring, Peldetix and ERP
                             ' paths pass the text unchanged.
-                            cNSC.PrintajDuplikatRacuna_Firmware314(CInt(txtBroj.Text), sErr)
+                            cNSC.PrintajDuplikatRacuna_Firmware314(nBrojBF, sErr)
                             cNSC.Dispose()
                             If sErr <> "" Then ErrorMessage(sErr)
                         Case 3  'ERP Consulting
@@ -568,8 +581,15 @@ Public Class FiskalnePostavkeForm
                         Case 5  'F-Link RS
                         Case 6  'Peldetix HCP
                         Case 8  'Config
+                            Dim nBrojBF As Integer
+                            Try
+                                nBrojBF = CInt(txtBroj.Text)
+                            Catch ex As Exception
+                                WarningMessage("Unesite broj Fiskalnog računa (BF) za koji želite štampati duplikat!")
+                                Exit Select
+                            End Try
                             cConfig = New classConfig
-                            cConfig.PrintajDuplikatRacuna(CInt(txtBroj.Text), sErr)
+                            cConfig.PrintajDuplikatRacuna(nBrojBF, sErr)
                             cConfig.Dispose()
                             If sErr <> "" Then ErrorMessage(sErr)
                     End Select
@@ -579,11 +599,11 @@ Public Class FiskalnePostavkeForm
                     Case 0  'Tring
                         If gTRINGSign = "" Then
                             WarningMessage("Prvo snimite postavke printera. Zatvorite ovaj prozor pa pokušajte ponovo.")
-                            Exit Sub
+                            Exit Select
                         End If
                         If String.IsNullOrEmpty(txtBroj.Text) Then
                             WarningMessage("Unesite broj Dnevnog Izvještaja za koji želite štampati duplikat!")
-                            Exit Sub
+                            Exit Select
                         Else
                             ms = cTring.StampatiDuplikatDnevnogIzvjestaja30(txtBroj.Text)
                             cTring.PosaljiServeru(ms, sErr)
@@ -617,21 +637,28 @@ Public Class FiskalnePostavkeForm
                     Case 5  'F-Link RS
                     Case 6  'Peldetix HCP
                     Case 8  'Config
+                        Dim nBrojDI As Integer
+                        Try
+                            nBrojDI = CInt(txtBroj.Text)
+                        Catch ex As Exception
+                            WarningMessage("Unesite broj Dnevnog Izvještaja za koji želite štampati duplikat!")
+                            Exit Select
+                        End Try
                         cConfig = New classConfig
-                        cConfig.PrintajDuplikatDnevnogIzvjestaja(CInt(txtBroj.Text), sErr)
+                        cConfig.PrintajDuplikatDnevnogIzvjestaja(nBrojDI, sErr)
                         cConfig.Dispose()
                         If sErr <> "" Then ErrorMessage(sErr)
                 End Select
             Case 2  'Reklamirani fiskalni racun
                 If String.IsNullOrEmpty(txtBroj.Text) Then
                     WarningMessage("Unesite broj reklamiranog fiskalnog računa (RF) za koji želite štampati duplikat!")
-                    Exit Sub
+                    Exit Select
                 Else    'provjeri da li je komanda online
                     Select Case rgPrinteri.EditValue
                         Case 0  'Tring
                             If gTRINGSign = "" Then
                                 WarningMessage("Prvo snimite postavke printera. Zatvorite ovaj prozor pa pokušajte ponovo.")
-                                Exit Sub
+                                Exit Select
                             End If
                             ms = cTring.StampatiDuplikatReklamiranogRacuna30(txtBroj.Text)
                             cTring.PosaljiServeru(ms, sErr)
@@ -644,8 +671,15 @@ Public Class FiskalnePostavkeForm
                             cPeldetix.DuplicatReklamiranog(txtBroj.Text)
                             cPeldetix.Dispose()
                         Case 2  'NSC
+                            Dim nBrojRF As Integer
+                            Try
+                                nBrojRF = CInt(txtBroj.Text)
+                            Catch ex As Exception
+                                WarningMessage("Unesite broj reklamiranog fiskalnog računa (RF) za koji želite štampati duplikat!")
+                                Exit Select
+                            End Try
                             cNSC = New classNSCtxt
-                            cNSC.PrintajDuplikatReklamiranogRacuna_Firmware314(CInt(txtBroj.Text), sErr)
+                            cNSC.PrintajDuplikatReklamiranogRacuna_Firmware314(nBrojRF, sErr)
                             cNSC.Dispose()
                             If sErr <> "" Then ErrorMessage(sErr)
                         Case 3  'ERP Consulting
@@ -659,8 +693,15 @@ Public Class FiskalnePostavkeForm
                         Case 5  'F-Link RS
                         Case 6  'Peldetix HCP
                         Case 8  'Config
+                            Dim nBrojRF As Integer
+                            Try
+                                nBrojRF = CInt(txtBroj.Text)
+                            Catch ex As Exception
+                                WarningMessage("Unesite broj reklamiranog fiskalnog računa (RF) za koji želite štampati duplikat!")
+                                Exit Select
+                            End Try
                             cConfig = New classConfig
-                            cConfig.PrintajDuplikatReklamiranogRacuna(CInt(txtBroj.Text), sErr)
+                            cConfig.PrintajDuplikatReklamiranogRacuna(nBrojRF, sErr)
                             cConfig.Dispose()
                             If sErr <> "" Then ErrorMessage(sErr)
                     End Select
@@ -671,8 +712,7 @@ Public Class FiskalnePostavkeForm
             ms.Dispose()
         End If
         If rgPrinteri.EditValue = 0 Then
-            ' The Tring object is disposed here only when the Select above finished without an
-            ' early Exit Sub.
+            ' The Tring object created for driver 0 is disposed here.
             cTring.Dispose()
         End If
 
