@@ -97,10 +97,12 @@ Public Class FolioForm
             dsGost = svc.Folio_PopulateGCGosti(gFirmaGUID)
             svc.Close()
         Catch WebExc As Net.WebException
+            svc.Abort()
             GlobalServiceMessage("FolioForm-PopulateGCGosti", WebExc.ToString)
             ' On failure the grid gets no data source and the list stays empty.
             Exit Sub
         Catch Exc As Exception
+            svc.Abort()
             WarningMessage(Exc.ToString)
             Exit Sub
         End Try
@@ -137,10 +139,12 @@ Public Class FolioForm
             StrTmp1 = svc.Folio_PopulateFolio(gFirmaGUID, gHotel_ObjekatID, Vrsta, KontoKONTO, KontoNAZIV)
             svc.Close()
         Catch WebExc As Net.WebException
+            svc.Abort()
             GlobalServiceMessage("FolioForm-PopulateFolio", WebExc.ToString)
             ' On failure the previous bill stays in the text box.
             Exit Sub
         Catch Exc As Exception
+            svc.Abort()
             WarningMessage(Exc.ToString)
             Exit Sub
         End Try
