@@ -402,7 +402,7 @@ Partial Class GKBilansKupaca
         Me.XrLabel38.StylePriority.UseFont = False
         Me.XrLabel38.StylePriority.UseTextAlignment = False
         XrSummary1.FormatString = "{0:n2}"
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel38.Summary = XrSummary1
         Me.XrLabel38.Text = "XrLabel11"
         Me.XrLabel38.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -418,7 +418,7 @@ Partial Class GKBilansKupaca
         Me.XrLabel37.StylePriority.UseFont = False
         Me.XrLabel37.StylePriority.UseTextAlignment = False
         XrSummary2.FormatString = "{0:n2}"
-        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel37.Summary = XrSummary2
         Me.XrLabel37.Text = "XrLabel10"
         Me.XrLabel37.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -434,7 +434,7 @@ Partial Class GKBilansKupaca
         Me.XrLabel40.StylePriority.UseFont = False
         Me.XrLabel40.StylePriority.UseTextAlignment = False
         XrSummary3.FormatString = "{0:n2}"
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel40.Summary = XrSummary3
         Me.XrLabel40.Text = "XrLabel13"
         Me.XrLabel40.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -450,7 +450,7 @@ Partial Class GKBilansKupaca
         Me.XrLabel39.StylePriority.UseFont = False
         Me.XrLabel39.StylePriority.UseTextAlignment = False
         XrSummary4.FormatString = "{0:n2}"
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel39.Summary = XrSummary4
         Me.XrLabel39.Text = "XrLabel12"
         Me.XrLabel39.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -466,7 +466,7 @@ Partial Class GKBilansKupaca
         Me.XrLabel36.StylePriority.UseFont = False
         Me.XrLabel36.StylePriority.UseTextAlignment = False
         XrSummary5.FormatString = "{0:n2}"
-        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel36.Summary = XrSummary5
         Me.XrLabel36.Text = "XrLabel9"
         Me.XrLabel36.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -482,7 +482,7 @@ Partial Class GKBilansKupaca
         Me.XrLabel33.StylePriority.UseFont = False
         Me.XrLabel33.StylePriority.UseTextAlignment = False
         XrSummary6.FormatString = "{0:n2}"
-        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel33.Summary = XrSummary6
         Me.XrLabel33.Text = "XrLabel6"
         Me.XrLabel33.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -498,7 +498,7 @@ Partial Class GKBilansKupaca
         Me.XrLabel32.StylePriority.UseFont = False
         Me.XrLabel32.StylePriority.UseTextAlignment = False
         XrSummary7.FormatString = "{0:n2}"
-        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel32.Summary = XrSummary7
         Me.XrLabel32.Text = "XrLabel5"
         Me.XrLabel32.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -514,7 +514,7 @@ Partial Class GKBilansKupaca
         Me.XrLabel35.StylePriority.UseFont = False
         Me.XrLabel35.StylePriority.UseTextAlignment = False
         XrSummary8.FormatString = "{0:n2}"
-        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel35.Summary = XrSummary8
         Me.XrLabel35.Text = "XrLabel8"
         Me.XrLabel35.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -530,7 +530,7 @@ Partial Class GKBilansKupaca
         Me.XrLabel34.StylePriority.UseFont = False
         Me.XrLabel34.StylePriority.UseTextAlignment = False
         XrSummary9.FormatString = "{0:n2}"
-        XrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel34.Summary = XrSummary9
         Me.XrLabel34.Text = "XrLabel7"
         Me.XrLabel34.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
