@@ -36,9 +36,11 @@ Public Class GKBilansKupaca
                 Return
             End If
         Catch ex As Net.WebException
+            cloudSC.Abort()
             GlobalServiceMessage("BilansKupacaDob-0", ex.ToString)
             Return
         Catch exp As Exception
+            cloudSC.Abort()
             WarningMessage(SCGUID & "-->" & exp.ToString)
             Return
         End Try
@@ -70,9 +72,9 @@ Public Class GKBilansKupaca
         lblUkupno.Text = LR(557, -1) 'Ukupno
         txtCopyRight.Text = My.Application.Info.Copyright
         If GetFirma.DatumNaDokumentima Then
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now 'imeprezime
+            txtUser.Text = GetUser.Ime & " " & Microsoft.VisualBasic.Left(GetUser.Prezime, 1) & ". " & Now 'imeprezime
         Else
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            txtUser.Text = GetUser.Ime & " " & Microsoft.VisualBasic.Left(GetUser.Prezime, 1) & ". "
         End If
 
         If isTop10 = 1 OrElse isSortSaldo Then
