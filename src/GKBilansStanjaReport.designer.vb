@@ -228,7 +228,7 @@ Partial Class GKBilansStanjaReport
         Me.fldBOLDE.AnchorVertical = DevExpress.XtraReports.UI.VerticalAnchorStyles.Both
         Me.fldBOLDE.Borders = DevExpress.XtraPrinting.BorderSide.Bottom
         Me.fldBOLDE.CanGrow = False
-        Me.fldBOLDE.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "DTBilansUspjeha.BOLDE")})
+        Me.fldBOLDE.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "DTBilansStanja.BOLDE")})
         Me.fldBOLDE.LocationFloat = New DevExpress.Utils.PointFloat(451.25!, 0!)
         Me.fldBOLDE.Multiline = True
         Me.fldBOLDE.Name = "fldBOLDE"
