@@ -28,6 +28,7 @@ Public Class GKBlagIzvjestaj
             DS = MELSARO.Report_BlagajnickiIzvjestaj(gFirmaGUID, VN, NALOG, DATNALOG, bProtu)
             MELSARO.Close()
         Catch ex As Exception
+            MELSARO.Abort()
             GreskaBL = ex.ToString
         End Try
 
@@ -127,9 +128,9 @@ Public Class GKBlagIzvjestaj
         txtCopyRight.Text = My.Application.Info.Copyright
 
         If GetFirma.DatumNaDokumentima Then
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now()
+            txtUser.Text = GetUser.Ime & " " & Microsoft.VisualBasic.Left(GetUser.Prezime, 1) & ". " & Now()
         Else
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            txtUser.Text = GetUser.Ime & " " & Microsoft.VisualBasic.Left(GetUser.Prezime, 1) & ". "
         End If
     End Sub
 
