@@ -585,7 +585,7 @@ Partial Class GKBlagIzvjestajPeriod
         Me.fldPrometPrimitak.StylePriority.UseFont = False
         Me.fldPrometPrimitak.StylePriority.UseTextAlignment = False
         XrSummary4.FormatString = "{0:n2}"
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.fldPrometPrimitak.Summary = XrSummary4
         Me.fldPrometPrimitak.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '
@@ -605,7 +605,7 @@ Partial Class GKBlagIzvjestajPeriod
         Me.fldPrometIzdatak.StylePriority.UsePadding = False
         Me.fldPrometIzdatak.StylePriority.UseTextAlignment = False
         XrSummary5.FormatString = "{0:n2}"
-        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.fldPrometIzdatak.Summary = XrSummary5
         Me.fldPrometIzdatak.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '

@@ -160,7 +160,7 @@ Public Class GKBlagIzvjestajPeriod
         fldPrethodniIzdatak.Text = FormatNumber(PretPot, 2)
         fldPrethodniSaldo.Text = FormatNumber(PretSaldo, 2)
 
-        ' The receipt and payment turnover fields use the page running summaries from the
+        ' The receipt and payment turnover fields use the report running summaries from the
         ' designer; only the balance is set here.
         fldPrometSaldo.Text = FormatNumber(PrometSaldo, 2)
 
