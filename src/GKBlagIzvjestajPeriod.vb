@@ -34,6 +34,7 @@ Public Class GKBlagIzvjestajPeriod
             ws.Close()
         Catch ex As Exception
             greska = ex.ToString
+            ws.Abort()
         End Try
 
         ' On a service failure the exception text is shown as the title, and Exit Sub skips every
@@ -183,10 +184,9 @@ Public Class GKBlagIzvjestajPeriod
         txtCopyRight.Text = My.Application.Info.Copyright
 
         If GetFirma.DatumNaDokumentima Then
-            ' Substring(0, 1) throws if the surname is empty.
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            txtUser.Text = GetUser.Ime & " " & Microsoft.VisualBasic.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            txtUser.Text = GetUser.Ime & " " & Microsoft.VisualBasic.Left(GetUser.Prezime, 1) & ". "
         End If
 
     End Sub
