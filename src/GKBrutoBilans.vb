@@ -54,9 +54,11 @@ Partial Public Class GKBrutoBilans
                 ' In modes 91 to 93 the same message stops construction.
                 If pWebServiceErMess <> "" Then WarningMessage(pWebServiceErMess)
             Catch ex1 As System.Net.WebException
+                bs.Abort()
                 GlobalServiceMessage("GKBrutoBilans-0", ex1.ToString)
                 Exit Sub
             Catch ex As Exception
+                bs.Abort()
                 WarningMessage(pWebServiceErMess + "-->" + ex.ToString)
                 Exit Sub
             End Try
@@ -296,10 +298,10 @@ Partial Public Class GKBrutoBilans
         txtCopyRight.Text = My.Application.Info.Copyright
 
         If GetFirma.DatumNaDokumentima Then
-            ' Substring(0, 1) throws if the user's surname is empty.
-            txtUser.Text = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". " + CStr(Now)
+            ' Only the first letter of the user's surname is shown.
+            txtUser.Text = GetUser.Ime + " " + Microsoft.VisualBasic.Left(GetUser.Prezime, 1) + ". " + CStr(Now)
         Else
-            txtUser.Text = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". "
+            txtUser.Text = GetUser.Ime + " " + Microsoft.VisualBasic.Left(GetUser.Prezime, 1) + ". "
         End If
         GHKlasa.BackColor = Color.LightGray
 
