@@ -44,7 +44,7 @@ Public Class GKCesijeReport
                 txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
             End If
         Catch ex As Exception
-
+            Proxy.Abort()
         End Try
     End Sub
 
