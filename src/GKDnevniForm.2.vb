@@ -355,20 +355,20 @@ Partial Public Class GKDnevniForm
         Dim DatDokum As DateTime
         Dim IDVEZNI As Integer = 0
 
-        ' The empty catch means that a failing cell read skips the reads after it, and those
-        ' fields keep their defaults. The report still opens either way.
+        ' If a cell read fails, the error is shown and the report is not opened.
         Try
-            Dok = GView.GetFocusedRowCellValue(colGKM_DOK)
-            Partner = GView.GetFocusedRowCellValue(colGKM_PARTNER)
-            OpcPrimatelja = GView.GetFocusedRowCellValue(colPARTNER)
+            Dok = NullToPrazno(GView.GetFocusedRowCellValue(colGKM_DOK))
+            Partner = NullToPrazno(GView.GetFocusedRowCellValue(colGKM_PARTNER))
+            OpcPrimatelja = NullToPrazno(GView.GetFocusedRowCellValue(colPARTNER))
             ' A row normally has an amount on only one side, so the sum gives that amount, e.g. 0
-            ' + 150.00 = 150.00. If either cell is DBNull, CDec throws, and Iznos and the fields
-            ' after it stay at their defaults.
-            Iznos = CDec(GView.GetFocusedRowCellValue(colGKM_DUGUJE)) + CDec(GView.GetFocusedRowCellValue(colGKM_POTRAZUJE))
-            Napomena = GView.GetFocusedRowCellValue(colGKM_OPIS)
+            ' + 150.00 = 150.00. An empty (DBNull) cell counts as 0, an empty text as "".
+            Iznos = NullToNula(GView.GetFocusedRowCellValue(colGKM_DUGUJE)) + NullToNula(GView.GetFocusedRowCellValue(colGKM_POTRAZUJE))
+            Napomena = NullToPrazno(GView.GetFocusedRowCellValue(colGKM_OPIS))
             DatDokum = GView.GetFocusedRowCellValue(colGKM_DATDOK)
-            IDVEZNI = GView.GetFocusedRowCellValue(colGKM_VEZNIID)
-        Catch
+            IDVEZNI = NullToInt32(GView.GetFocusedRowCellValue(colGKM_VEZNIID))
+        Catch ex As Exception
+            WarningMessage(ex.Message)
+            Exit Sub
         End Try
 
         ' DatDok, UplRaz and Firma are passed with the values they were declared with.
