@@ -105,7 +105,11 @@ Partial Public Class GKDnevniForm
                                     End Try
                                 End If
                                 If System.IO.File.Exists(myDatoteka) Then
-                                    System.IO.File.Move(myDatoteka, myDatotekaTo)
+                                    Try
+                                        System.IO.File.Move(myDatoteka, myDatotekaTo)
+                                    Catch ex As Exception
+                                        myError += ex.Message & vbNewLine
+                                    End Try
                                 End If
 
                                 myDatoteka = System.IO.Path.GetFileNameWithoutExtension(myDatoteka) & ".nap"
@@ -183,13 +187,20 @@ Partial Public Class GKDnevniForm
                                         myCloudDocumentManager.Close()
                                         If GUID.StartsWith("ERROR:") Then
                                             WarningMessage(GUID.Substring(6))
+                                            fs.Close()
+                                            fs.Dispose()
+                                            Continue For
                                         Else
                                             GUID = myTableName & "/" & myFileName & "|" & FormatNumber(fs.Length / 1024, 2)
                                         End If
                                     Catch pEx As System.Net.WebException
+                                        fs.Close()
+                                        myCloudDocumentManager.Abort()
                                         GlobalServiceMessage("GKDnevni_syvoza_CallBack", pEx.ToString)
                                         Exit Sub
                                     Catch ex As Exception
+                                        fs.Close()
+                                        myCloudDocumentManager.Abort()
                                         WarningMessage(ex.ToString)
                                         Exit Sub
                                     End Try
