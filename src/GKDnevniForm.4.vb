@@ -44,7 +44,7 @@ Partial Public Class GKDnevniForm
             End With
             '-'
             Try
-                Dim SR As New IO.StreamReader(fajl)
+                Using SR As New IO.StreamReader(fajl)
                 Dim blnVNUzmiU_Zaglavlje_IzReda As Boolean = False
                 While SR.EndOfStream = False
                     MREC = SR.ReadLine
@@ -94,6 +94,7 @@ Partial Public Class GKDnevniForm
                     '-'
                     dtNalog.Rows.Add(slog)
                 End While
+                End Using
                 dsNaloga.Tables.Add(dtNalog)
                 ' Only the first accepted row's VN, nalog number and date are checked here; later
                 ' rows are imported with their own values. A result of 0 imports at once, above 0
@@ -425,6 +426,12 @@ Partial Public Class GKDnevniForm
                             SetHourGlass(False)
                             GlobalServiceMessage("GKNalogMapiranjeForm-Snimi", ex.ToString)
                             Exit Sub
+                        Finally
+                            Try
+                                If BLWS.State = ServiceModel.CommunicationState.Faulted Then BLWS.Abort() Else BLWS.Close()
+                            Catch
+                                BLWS.Abort()
+                            End Try
                         End Try
                         ds.Dispose()
                         PopulateTLV()
