@@ -59,6 +59,7 @@ Public Class GKExcelInject
                 Exit Sub
             End If
         Catch ex As Exception
+            Proxy.Abort()
             WarningMessage(ex.ToString)
             Exit Sub
         End Try
