@@ -99,6 +99,7 @@ Public Class GKExportBrineDor
                 Exit Sub
             End If
         Catch ex As Exception
+            ws.Abort()
             Cursor.Current = Cursors.Default
             ErrorMessage(ex.ToString)
             Exit Sub
