@@ -81,6 +81,7 @@ Public Class GKExportSymerex
                 Exit Sub
             End If
         Catch bex As Exception
+            BL.Abort()
             Cursor.Current = Cursors.Default
             ' The full exception text is shown, including the type and stack trace.
             Call ErrorMessage(bex.ToString)
@@ -131,6 +132,7 @@ Public Class GKExportSymerex
                 Exit Sub
             End If
         Catch bex As Exception
+            BL.Abort()
             Cursor.Current = Cursors.Default
             Call ErrorMessage(bex.ToString)
             Exit Sub
@@ -177,6 +179,7 @@ Public Class GKExportSymerex
                 Exit Sub
             End If
         Catch bex As Exception
+            BL.Abort()
             Cursor.Current = Cursors.Default
             Call ErrorMessage(bex.ToString)
             Exit Sub
@@ -223,6 +226,7 @@ Public Class GKExportSymerex
                 Exit Sub
             End If
         Catch bex As Exception
+            BL.Abort()
             Cursor.Current = Cursors.Default
             Call ErrorMessage(bex.ToString)
             Exit Sub
@@ -270,6 +274,7 @@ Public Class GKExportSymerex
                 Exit Sub
             End If
         Catch bex As Exception
+            BL.Abort()
             Cursor.Current = Cursors.Default
             Call ErrorMessage(bex.ToString)
             Exit Sub
@@ -318,6 +323,7 @@ Public Class GKExportSymerex
                 Exit Sub
             End If
         Catch bex As Exception
+            BL.Abort()
             Cursor.Current = Cursors.Default
             Call ErrorMessage(bex.ToString)
             Exit Sub
@@ -374,6 +380,7 @@ Public Class GKExportSymerex
                 Exit Sub
             End If
         Catch bex As Exception
+            BL.Abort()
             Cursor.Current = Cursors.Default
             Call ErrorMessage(bex.ToString)
             Exit Sub
@@ -501,6 +508,7 @@ Public Class GKExportSymerex
             ' sent.
             MsgBox("Odabrane datotke su ponovo poslane." & vbNewLine & cf, MsgBoxStyle.Information, "FTP")
         Catch ex As Exception
+            BL.Abort()
             Cursor.Current = Windows.Forms.Cursors.Default
             ErrorMessage(ex.ToString)
         End Try
