@@ -132,7 +132,7 @@ Partial Public Class GKGodisnjiObrasciForm
         novired("POM_RACUNOVODJAJMBG") = txtJMBGRacunovodje.Text
 
 
-        novired("POM_PUTDOEXCELA") = ""
+        novired("POM_PUTDOEXCELA") = txtFajlExcel.Text
 
         ' The new row is added before row 0 is removed, so the table is never left empty. With one
         ' saved row, the edited row ends up at index 0 for later reads.
