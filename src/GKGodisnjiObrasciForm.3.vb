@@ -32,6 +32,7 @@ Partial Public Class GKGodisnjiObrasciForm
         ds = classGKDnevni.GodisnjiObrasci_ExcelPriprema(dePeriodOd.EditValue, dePeriodDo.EditValue, txtKontaVodaNepogoda.Text)
         Dim postojePGP As Boolean = False
         Dim POK4Preth As Boolean = False
+        Dim POK4Tek As Boolean = False
         Dim Iznos As Decimal = 0
         Dim IznosPG As Decimal = 0
         Dim row As DataRow
@@ -60,6 +61,7 @@ Partial Public Class GKGodisnjiObrasciForm
         If ds.Tables.Contains("TekGod4") Then
             If ds.Tables("TekGod4").Rows.Count > 0 Then
                 ds.Tables("TekGod4").PrimaryKey = New DataColumn() {ds.Tables("TekGod4").Columns("ANALITIKA")}
+                POK4Tek = True
             End If
         End If
         If ds.Tables.Contains("PretGod4") Then
@@ -87,9 +89,9 @@ Partial Public Class GKGodisnjiObrasciForm
         ProgressBar.Visible = True
         ProgressBar.EditValue = 0
         ProgressBar.Refresh()
-        ' Paired with EndUpdate at the end of the method. Any new early exit added after this
-        ' point must also call EndUpdate.
+        ' Paired with EndUpdate in the Finally block at the end of the method.
         ExcelGO.BeginUpdate()
+        Try
         ' Covers every three-digit account 000 to 999 in sheet rows 1 to 1000, so row = i + 1.
         For i = 0 To 999
             Konto = i
@@ -135,6 +137,7 @@ Partial Public Class GKGodisnjiObrasciForm
         ' Covers every four-digit account 0000 to 9999 in rows 50 to 10049 (row = i + 50). F holds
         ' the account, G the amount and H the prior year.
         For i = 0 To 9999
+            IznosPG = 0
             Konto = i
             Konto = Strings.Left("0000", 4 - Konto.Length) + Konto
             If POK4Preth = True Then
@@ -149,7 +152,7 @@ Partial Public Class GKGodisnjiObrasciForm
                 pom3 = FMDec(IznosPG, 0)
                 Sheet1.Cells("H" & (50 + i).ToString).Value = FMDec(pom3, 2)
             End If
-            row = ds.Tables("TekGod4").Rows.Find(Konto)
+            row = If(POK4Tek, ds.Tables("TekGod4").Rows.Find(Konto), Nothing)
             If row Is Nothing Then
                 Iznos = 0
             Else
@@ -159,8 +162,8 @@ Partial Public Class GKGodisnjiObrasciForm
             End If
             pom3 = FMDec(Iznos, 0)
             Sheet1.Cells("F" & (50 + i).ToString).Value = Konto
-            ' Uses the same class rule as the three-digit block. IznosPG is reset here only when
-            ' the prior-year four-digit table has rows.
+            ' Uses the same class rule as the three-digit block. IznosPG is reset at the start of
+            ' each pass and set above only when the prior-year four-digit table has rows.
             If Konto.Substring(0, 1) = "5" Or Konto.Substring(0, 1) = "6" Then
                 Sheet1.Cells("G" & (50 + i).ToString).Value = FMDec(pom3, 2)
             Else
@@ -460,7 +463,9 @@ Partial Public Class GKGodisnjiObrasciForm
 
         ProgressBar.PerformStep()
         ProgressBar.Update()
-        ExcelGO.EndUpdate()
+        Finally
+            ExcelGO.EndUpdate()
+        End Try
         Return True
     End Function
 
