@@ -171,7 +171,7 @@ Public Class GKImportBlagajna
         If Not dtTabelaGK.Columns.Contains("OPIS") Then
             dtTabelaGK.Columns.Add("OPIS", GetType(String))
             For i = 0 To dtTabelaGK.Rows.Count - 1
-                dtTabelaGK.Rows(i)("OPIS") = "Faktura " & dtTabelaGK.Rows(i)("FAKTURA")
+                If dtTabelaGK.Columns.Contains("FAKTURA") Then dtTabelaGK.Rows(i)("OPIS") = "Faktura " & dtTabelaGK.Rows(i)("FAKTURA")
             Next
             dtTabelaGK.AcceptChanges()
         End If
