@@ -143,7 +143,18 @@ Public Class GKImportDinersForm
         ' Auto mode infers the tables from the file. Tables(0) must be the header (GK_TEMELJNICA)
         ' and Tables(1) the items (STAVKA_DNEVNIKA), the layout Export_XML_Writer produces by
         ' nesting the items in the header.
-        DSxml.ReadXml(txtDatoteka.Text, XmlReadMode.Auto)           'citam XML datoteke
+        Try
+            DSxml.ReadXml(txtDatoteka.Text, XmlReadMode.Auto)           'citam XML datoteke
+        Catch ex As Exception
+            WarningMessage("Neispravna XML datoteka.")
+            DSxml.Dispose()
+            Exit Sub
+        End Try
+        If DSxml.Tables.Count < 2 Then
+            WarningMessage("XML datoteka nema stavki.")
+            DSxml.Dispose()
+            Exit Sub
+        End If
         Dim MyDataRow As DataRow
         Dim i As Integer
 
@@ -444,8 +455,8 @@ Public Class GKImportDinersForm
         Dim iPOT As Decimal = 0
 
         For i = 0 To myDT.Rows.Count - 1
-            iDUG += myDT.Rows(i).Item("GKM_DUGUJE")
-            iPOT += myDT.Rows(i).Item("GKM_POTRAZUJE")
+            iDUG += NullToNula(myDT.Rows(i).Item("GKM_DUGUJE"))
+            iPOT += NullToNula(myDT.Rows(i).Item("GKM_POTRAZUJE"))
         Next
 
         ' Built in memory first so nothing touches the disk until the user confirms a file name.
