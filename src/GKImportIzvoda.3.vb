@@ -151,6 +151,8 @@ Partial Public Class GKImportIzvoda
                             MsgBox("NEISPRAVAN FORMAT DATOTEKE. Prva linija u datoteci mora biti IZ linija.", MsgBoxStyle.OkOnly, "NEISPRAVAN FORMAT")
                             ' Exit Sub here skips the rule matching at the end of the method,
                             ' and the grid keeps showing the previous file.
+                            sr.Close()
+                            sr.Dispose()
                             Exit Sub
                         End If
 
@@ -762,6 +764,8 @@ Partial Public Class GKImportIzvoda
                     ' found in the file.
                     MsgBox(linija & vbCrLf & ex.ToString)
                 End Try
+                sr.Close()
+                sr.Dispose()
 
             Case CInt(GKbanke.ID_Izvoda_PrivBankaMIN)
                 Dim myDT As New DataTable("Halcom")
@@ -1077,6 +1081,11 @@ Partial Public Class GKImportIzvoda
                     srCov.Dispose()
                 Catch ex As Exception
                     MsgBox(ex.ToString)
+                Finally
+                    sr.Close()
+                    sr.Dispose()
+                    srCov.Close()
+                    srCov.Dispose()
                 End Try
 
             Case 8
@@ -1092,17 +1101,15 @@ Partial Public Class GKImportIzvoda
                     Dim naTeret As Decimal = 0.0
 
                     If linija.StartsWith("IZ") Then
-                        ' Amounts are whole hundredths read through CInt. A field above
-                        ' 2,147,483,647 (21,474,836.47 as money) overflows and ends the load
-                        ' in the Catch.
-                        naTeret = CInt(CitajDioLinije(linija, 58, 17)) / 100
-                        uKorist = CInt(CitajDioLinije(linija, 75, 17)) / 100
+                        ' Amounts are whole hundredths read as Decimal.
+                        naTeret = CDec(CitajDioLinije(linija, 58, 17)) / 100
+                        uKorist = CDec(CitajDioLinije(linija, 75, 17)) / 100
 
                         lbnUKorist.Text = FMDec(uKorist, 2)
                         lbnNaTeret.Text = FMDec(naTeret, 2)
 
                         Dim PrijePreKorisSVE As String = CitajDioLinije(linija, 92, 17)
-                        lbnSaldo.Text = FMDec(CInt(CitajDioLinije(linija, 92, 17)) / 100, 2)
+                        lbnSaldo.Text = FMDec(CDec(CitajDioLinije(linija, 92, 17)) / 100, 2)
 
                         txtRacun.Text = CitajDioLinije(linija, 3, 16)
                         deDatumNaloga.EditValue = PretvoriUDatum(CitajDioLinije(linija, 109, 8))
@@ -1152,7 +1159,7 @@ Partial Public Class GKImportIzvoda
                         dr.Item("Nauceno") = String.Empty
                         dr.Item("RED_BR") = i
                         tipTransakcije = CitajDioLinije(linija, 378, 1)
-                        naTeret = FMDec(CInt(CitajDioLinije(linija, 379, 17)) / 100, 2)
+                        naTeret = FMDec(CDec(CitajDioLinije(linija, 379, 17)) / 100, 2)
 
                         dr.Item("NALOGOPRIMAC_1") = CitajDioLinije(linija, 203, 35)
                         dr.Item("NALOGOPRIMAC_2") = CitajDioLinije(linija, 133, 35)
@@ -1179,6 +1186,9 @@ Partial Public Class GKImportIzvoda
                 Catch ex As Exception
                     MsgBox(ex.ToString)
                     Exit Sub
+                Finally
+                    sr.Close()
+                    sr.Dispose()
                 End Try
 
             Case CInt(GKbanke.ID_Izvoda_Sberbank_SBERAIOTXT)
@@ -1196,13 +1206,13 @@ Partial Public Class GKImportIzvoda
                         Dim saldo As String = CitajDioLinije(linija, 55, 17)
                         ' Math.Abs shows the header debit and credit without sign; the balance
                         ' below keeps its sign.
-                        naTeret = CDec(Math.Abs(CInt(CitajDioLinije(linija, 39, 17)))) / 100
-                        uKorist = CDec(Math.Abs(CInt(CitajDioLinije(linija, 56, 17)))) / 100
+                        naTeret = Math.Abs(CDec(CitajDioLinije(linija, 39, 17))) / 100
+                        uKorist = Math.Abs(CDec(CitajDioLinije(linija, 56, 17))) / 100
 
                         lbnUKorist.Text = FMDec(uKorist, 2)
                         lbnNaTeret.Text = FMDec(naTeret, 2)
 
-                        lbnSaldo.Text = FMDec(CInt(CitajDioLinije(linija, 73, 17)) / 100, 2)
+                        lbnSaldo.Text = FMDec(CDec(CitajDioLinije(linija, 73, 17)) / 100, 2)
 
                         txtRacun.Text = CitajDioLinije(linija, 3, 16)
                         deDatumNaloga.EditValue = PretvoriUDatum(CitajDioLinije(linija, 90, 8))
@@ -1252,7 +1262,7 @@ Partial Public Class GKImportIzvoda
                         dr.Item("Nauceno") = String.Empty
                         dr.Item("RED_BR") = i
                         tipTransakcije = CitajDioLinije(linija, 301, 1)
-                        naTeret = FMDec(CInt(CitajDioLinije(linija, 302, 17)) / 100, 2)
+                        naTeret = FMDec(CDec(CitajDioLinije(linija, 302, 17)) / 100, 2)
 
                         dr.Item("NALOGOPRIMAC_1") = CitajDioLinije(linija, 126, 35)
                         dr.Item("NALOGOPRIMAC_2") = CitajDioLinije(linija, 56, 35)
@@ -1837,6 +1847,9 @@ Partial Public Class GKImportIzvoda
                         sr.Dispose()
                     Catch ex As Exception
                         MsgBox("Error Unicredit txt/dat:" & vbCrLf & ex.ToString)
+                    Finally
+                        sr.Close()
+                        sr.Dispose()
                     End Try
                 End Try
 
@@ -1861,6 +1874,8 @@ Partial Public Class GKImportIzvoda
                     srCov = New StreamReader(datotekaCov)
                 Catch ex As Exception
                     MsgBox(ex.ToString)
+                    sr.Close()
+                    sr.Dispose()
                     Exit Sub
                 End Try
                 Try
@@ -2158,12 +2173,13 @@ Partial Public Class GKImportIzvoda
                     GCC.RefreshDataSource()
                     IZODV_DS.Dispose()
                 Catch ex As Exception
+                    MsgBox(ex.ToString)
+                Finally
+                    sr.Close()
+                    sr.Dispose()
                 End Try
-                ' The Catch above does nothing, so parse errors here give no message and the
-                ' controls keep what was filled before the failure. The reader is closed here
-                ' in either case.
-                sr.Close()
-                sr.Dispose()
+                ' The Catch above reports parse errors, and the controls keep what was filled
+                ' before the failure. The reader is closed in the Finally, also on the early exit.
 
             Case 25
                 Dim myDT As New DataTable("Halcom")
@@ -2179,13 +2195,13 @@ Partial Public Class GKImportIzvoda
                         Dim saldo As String = CitajDioLinije(linija, 55, 17)
                         ' Same header layout as the case above, with the fields shifted and a
                         ' 25-character account.
-                        naTeret = CDec(Math.Abs(CInt(CitajDioLinije(linija, 48, 17)))) / 100
-                        uKorist = CDec(Math.Abs(CInt(CitajDioLinije(linija, 65, 17)))) / 100
+                        naTeret = Math.Abs(CDec(CitajDioLinije(linija, 48, 17))) / 100
+                        uKorist = Math.Abs(CDec(CitajDioLinije(linija, 65, 17))) / 100
 
                         lbnUKorist.Text = FMDec(uKorist, 2)
                         lbnNaTeret.Text = FMDec(naTeret, 2)
 
-                        lbnSaldo.Text = FMDec(CInt(CitajDioLinije(linija, 82, 17)) / 100, 2)
+                        lbnSaldo.Text = FMDec(CDec(CitajDioLinije(linija, 82, 17)) / 100, 2)
 
                         txtRacun.Text = CitajDioLinije(linija, 3, 25)
                         deDatumNaloga.EditValue = PretvoriUDatum(CitajDioLinije(linija, 99, 8))
@@ -2235,7 +2251,7 @@ Partial Public Class GKImportIzvoda
                         dr.Item("Nauceno") = String.Empty
                         dr.Item("RED_BR") = i
                         tipTransakcije = CitajDioLinije(linija, 301, 1)
-                        naTeret = FMDec(CInt(CitajDioLinije(linija, 302, 17)) / 100, 2)
+                        naTeret = FMDec(CDec(CitajDioLinije(linija, 302, 17)) / 100, 2)
 
                         dr.Item("NALOGOPRIMAC_1") = CitajDioLinije(linija, 126, 35)
                         dr.Item("NALOGOPRIMAC_2") = CitajDioLinije(linija, 56, 35)
@@ -2282,14 +2298,14 @@ Partial Public Class GKImportIzvoda
                         pos = sIznos.IndexOf("-")
                         sIznos = sIznos.Substring(pos)
                     End If
-                    naTeret = CDec(Math.Abs(CInt(sIznos))) / 100
+                    naTeret = Math.Abs(CDec(sIznos)) / 100
 
                     sIznos = CitajDioLinije(linija, 70, 17).Trim
                     If sIznos.Contains("-") Then
                         pos = sIznos.IndexOf("-")
                         sIznos = sIznos.Substring(pos)
                     End If
-                    uKorist = CDec(Math.Abs(CInt(sIznos))) / 100
+                    uKorist = Math.Abs(CDec(sIznos)) / 100
 
                     sIznos = CitajDioLinije(linija, 88, 17).Trim
                     If sIznos.Contains("-") Then
@@ -2297,7 +2313,7 @@ Partial Public Class GKImportIzvoda
                         sIznos = sIznos.Substring(pos)
                     End If
                     ' The balance keeps its sign, unlike the two totals above.
-                    saldo = CDec(CInt(sIznos)) / 100
+                    saldo = CDec(sIznos) / 100
 
                     lbnUKorist.Text = FMDec(uKorist, 2)
                     lbnNaTeret.Text = FMDec(naTeret, 2)
@@ -2353,7 +2369,6 @@ Partial Public Class GKImportIzvoda
                         Else
                             tipTransakcije = "C"
                         End If
-                        tipTransakcije = sIznos
 
                         sIznos = CitajDioLinije(linija, 135, 13)
                         ' Item amounts use the same handling of "-" and keep their sign.
@@ -2361,7 +2376,7 @@ Partial Public Class GKImportIzvoda
                             pos = sIznos.IndexOf("-")
                             sIznos = sIznos.Substring(pos)
                         End If
-                        naTeret = FMDec(CInt(sIznos) / 100, 2)
+                        naTeret = FMDec(CDec(sIznos) / 100, 2)
 
                         dr.Item("NALOGOPRIMAC_1") = CitajDioLinije(linija, 19, 35)
                         sIznos = CitajDioLinije(linija, 54, 20)
