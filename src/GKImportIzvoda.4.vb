@@ -20,19 +20,19 @@ Partial Public Class GKImportIzvoda
         Dim sVraca As String = ""
         Dim dVraca As Decimal = 0
 
-        sTemp = Ulaz.Substring(Ulaz.Length - 2, 2)
-        sVraca = Ulaz.Substring(0, Ulaz.Length - 2) + "," + sTemp
+        sTemp = Ulaz.Replace("-", "")
+        sVraca = sTemp.Substring(0, sTemp.Length - 2) + "," + sTemp.Substring(sTemp.Length - 2, 2)
 
         ' A minus sign anywhere in the text is removed and the value is negated, so both leading
         ' and trailing signs work.
-        If sVraca.Contains("-") Then
+        If Ulaz.Contains("-") Then
             sVraca = sVraca.Replace("-", "")
-            ' The string is converted to Decimal under the current culture, which must read the
-            ' inserted comma as the decimal separator.
-            dVraca = sVraca
+            ' The string is converted to Decimal with the inserted comma read as the decimal
+            ' separator, whatever the current culture.
+            dVraca = Decimal.Parse(sVraca, New NumberFormatInfo With {.NumberDecimalSeparator = ",", .NumberGroupSeparator = "."})
             dVraca = dVraca * -1
         Else
-            dVraca = sVraca
+            dVraca = Decimal.Parse(sVraca, New NumberFormatInfo With {.NumberDecimalSeparator = ",", .NumberGroupSeparator = "."})
         End If
 
         Return modPomocneFunkcije.FMDec(dVraca, 2)
@@ -223,6 +223,9 @@ Partial Public Class GKImportIzvoda
             dDecimale = CInt(Ulaz.Substring(iDuzina - 2, 2)) / 100
             sCijeliDio = Ulaz.Substring(0, iDuzina - 2)
 
+            If sCijeliDio.StartsWith("-") Then
+                Return -(CDec("0" & sCijeliDio.Substring(1)) + dDecimale)
+            End If
             Return CDec(sCijeliDio) + dDecimale
         Else
             Return 0
