@@ -159,7 +159,7 @@ Public Class GKImportKIF
             For ir = 0 To dt.Rows.Count - 1
                 ' Builds the description from the invoice number, e.g. FAKTURA 123 gives "Faktura
                 ' 123".
-                dt.Rows(ir)("OPIS") = "Faktura " & dt.Rows(ir)("FAKTURA")
+                If dt.Columns.Contains("FAKTURA") Then dt.Rows(ir)("OPIS") = "Faktura " & dt.Rows(ir)("FAKTURA")
             Next
             dt.AcceptChanges()
         End If
