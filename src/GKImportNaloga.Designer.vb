@@ -151,9 +151,9 @@ Partial Class GKImportNaloga
         Me.txtFile.Properties.Appearance.Options.UseFont = True
         Me.txtFile.Properties.AppearanceFocused.BackColor = System.Drawing.Color.FromArgb(CType(CType(181, Byte), Integer), CType(CType(190, Byte), Integer), CType(CType(214, Byte), Integer))
         Me.txtFile.Properties.AppearanceFocused.Options.UseBackColor = True
-        Me.txtFile.Properties.Mask.EditMask = "d6"
-        Me.txtFile.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.txtFile.Properties.MaxLength = 6
+        Me.txtFile.Properties.Mask.EditMask = ""
+        Me.txtFile.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.None
+        Me.txtFile.Properties.MaxLength = 0
         Me.txtFile.Size = New System.Drawing.Size(446, 20)
         Me.txtFile.TabIndex = 12
         '
