@@ -90,7 +90,13 @@ Public Class GKImportNaloga
             If OpenFD.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 txtFile.Text = OpenFD.FileName
                 tmpDS = New DataSet("GKImport")
-                tmpDS.ReadXml(txtFile.Text)
+                Try
+                    tmpDS.ReadXml(txtFile.Text)
+                Catch ex As Exception
+                    tmpDS = Nothing
+                    WarningMessage("Cloud: Import format Error " & ex.Message)
+                    Exit Sub
+                End Try
 
 
                 If tmpDS.Tables.Count > 0 AndAlso tmpDS.Tables(0).Rows.Count > 0 Then
@@ -207,7 +213,7 @@ Public Class GKImportNaloga
                 End If
 
                 Try
-                    Dim streamReader As New System.IO.StreamReader(CSVfajl)
+                    Using streamReader As New System.IO.StreamReader(CSVfajl)
                     Do While Not streamReader.EndOfStream
                         ' Fields are split on every semicolon with no quoting, so a semicolon
                         ' inside a description shifts all later columns.
@@ -254,6 +260,7 @@ Public Class GKImportNaloga
                         'da bi se mogla lovit grešku 
                         l = l + 1
                     Loop
+                    End Using
                     ' The table is added only after every line parsed. On any error tmpDS keeps no
                     ' tables, and Snimi then does nothing.
                     tmpDS.Tables.Add(tmpDT)
