@@ -257,7 +257,7 @@ Partial Class GKImportSyvoza
         Me.colOSNOVICA.AppearanceHeader.Options.UseTextOptions = True
         Me.colOSNOVICA.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
         Me.colOSNOVICA.Caption = "Osnovica"
-        Me.colOSNOVICA.DisplayFormat.FormatString = "d2"
+        Me.colOSNOVICA.DisplayFormat.FormatString = "n2"
         Me.colOSNOVICA.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.colOSNOVICA.FieldName = "OSNOVICA"
         Me.colOSNOVICA.Name = "colOSNOVICA"
