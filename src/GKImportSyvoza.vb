@@ -283,8 +283,8 @@ Public Class GKImportSyvoza
         Else
             Dim m As New classFirmaSettings
             m.Naziv = FirmaSettingsEnum.SyvozaFormatSloga.ToString
-            m.Value1 = myPath
-            m.Value2 = rgVrsta.EditValue.ToString
+            m.Value1 = rgVrsta.EditValue.ToString
+            m.Value2 = ""
             m.uBazi = 0
             FirmaSettings.Add(m, FirmaSettingsEnum.SyvozaFormatSloga.ToString)
         End If
@@ -470,6 +470,7 @@ Public Class GKImportSyvoza
                         End Try
                         '
                         Try
+                            dDATUM = Nothing
                             For myLoop = 0 To (myDataSet.Tables("DatumiRacuna").Rows.Count - 1)
                                 ' The first DatumiRacuna row with VrstaDatuma 137 supplies DATUM.
                                 ' If the table is missing, the Catch clears the date.
@@ -483,6 +484,7 @@ Public Class GKImportSyvoza
                         End Try
                         '
                         Try
+                            dDPO = dDATUM
                             For myLoop = 0 To (myDataSet.Tables("PlacilniRoki").Rows.Count - 1)
                                 ' The first PlacilniRoki row with code 13 supplies DPO. If the
                                 ' table is missing, DPO falls back to the invoice date.
