@@ -252,7 +252,7 @@ Partial Public Class GKKUFKIFForm
         ' The month filter runs after the running numbers are set, so RBR keeps its count for the
         ' whole year. March rows may start at 41 rather than 1. Index 0 of cboMjesec means no
         ' month filter.
-        If cboMjesec.SelectedIndex > 0 Then
+        If dt IsNot Nothing AndAlso cboMjesec.SelectedIndex > 0 Then
             Dim tempView As New DataView(dt.Copy)
             Try
                 tempView.RowFilter = "MJESEC=" & cboMjesec.SelectedIndex
@@ -269,7 +269,7 @@ Partial Public Class GKKUFKIFForm
 
 
         GCC.DataSource = dt
-        dt.Dispose()
+        If dt IsNot Nothing Then dt.Dispose()
         ' Colouring runs only after the new data source is bound, and only in colour mode.
         If isBojaMode = True Then
             Call ObojiSumnjive()
