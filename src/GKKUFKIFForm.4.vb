@@ -182,6 +182,8 @@ Partial Public Class GKKUFKIFForm
             GlobalServiceMessage("classGKServisi-PopulateGridKufKif", ex.ToString)
         Catch ex As Exception
             WarningMessage(vv & ex.ToString)
+        Finally
+            If tt.State <> System.ServiceModel.CommunicationState.Closed Then tt.Abort()
         End Try
 
         ' The grid is reloaded even when the call threw, so it shows whatever the server holds.
@@ -216,6 +218,8 @@ Partial Public Class GKKUFKIFForm
             Cursor.Current = Cursors.Default
             WarningMessage(vv & ex.ToString)
             Exit Sub
+        Finally
+            If tt.State <> System.ServiceModel.CommunicationState.Closed Then tt.Abort()
         End Try
 
         ' The grid is reloaded only after a successful call, because both Catch blocks exit first.
@@ -301,6 +305,8 @@ Partial Public Class GKKUFKIFForm
             GlobalServiceMessage("classGKServisi-PopulateGridKufKif", ex.ToString)
         Catch ex As Exception
             WarningMessage(vv & ex.ToString)
+        Finally
+            If tt.State <> System.ServiceModel.CommunicationState.Closed Then tt.Abort()
         End Try
 
         PopulateGW()
@@ -344,6 +350,8 @@ Partial Public Class GKKUFKIFForm
             GlobalServiceMessage("classGKServisi-Izmjena_Taraba", ex.ToString)
         Catch ex As Exception
             WarningMessage(vv & ex.ToString)
+        Finally
+            If tt.State <> System.ServiceModel.CommunicationState.Closed Then tt.Abort()
         End Try
 
         PopulateGW()
