@@ -128,6 +128,7 @@ Partial Public Class GKKUFKIFForm
 
         ' For KIF only the first two VAT amounts are subtracted; otherwise all three are. Example
         ' for KIF: 125.00 - 20.00 - 5.00 = 100.00.
+        If Not IsNumeric(txtIznos.Text) Then Exit Sub
         If MyPosiljalac = "KIF" Then
             mPDV2 = CDec(txtIznos.Text) - cePDV1.EditValue - cePDV2.EditValue
         Else
