@@ -128,6 +128,7 @@ Public Class GKKamataForm
                 End If
 
                 PartneriFrm.Close()
+                PartneriFrm.Dispose()
             End If
 
             cPartner.Dispose()
@@ -182,6 +183,7 @@ Public Class GKKamataForm
                 Exit Sub
             End If
         Catch ex As Exception
+            cKamate.Abort()
             MsgBox(ex.ToString)
             Exit Sub
         End Try
@@ -244,7 +246,7 @@ Public Class GKKamataForm
                                 dr("DATDOK") = DT2.Rows(j).Item("DATDOK")
                                 dr("DPO") = DT2.Rows(j).Item("DPO")
                                 dr("RAC") = 0D
-                                dr("PLA") = DT2.Rows(j).Item("PLA")
+                                dr("PLA") = DT2.Rows(j).Item("SALDO")
                                 dr("OPIS") = DT2.Rows(j).Item("OPIS")
                                 dr("SALDO") = DT.Rows(i).Item("SALDO")
                                 dr("DANI") = 0D
@@ -263,7 +265,7 @@ Public Class GKKamataForm
                                 dr("DATDOK") = DT2.Rows(j).Item("DATDOK")
                                 dr("DPO") = DT2.Rows(j).Item("DPO")
                                 dr("RAC") = 0D
-                                dr("PLA") = DT2.Rows(j).Item("PLA")
+                                dr("PLA") = DT2.Rows(j).Item("SALDO")
                                 dr("OPIS") = DT2.Rows(j).Item("OPIS")
                                 dr("SALDO") = DT.Rows(i).Item("SALDO")
                                 dr("DANI") = 0D
@@ -327,10 +329,10 @@ Public Class GKKamataForm
 
         For i = 0 To DT.Rows.Count - 1
             If DT.Rows(i).Item("VRSTA") = 0 Then
-                ' Days are counted to the current date, not to deNaDan. A due date in the future
+                ' Days are counted to deNaDan. A due date after it
                 ' gives 0.
-                DT.Rows(i).Item("DANI") = DateDiff(DateInterval.Day, DT.Rows(i).Item("DPO"), FMDT(Now))
-                DT.Rows(i).Item("DANITOTAL") = DateDiff(DateInterval.Day, DT.Rows(i).Item("DPO"), FMDT(Now))
+                DT.Rows(i).Item("DANI") = DateDiff(DateInterval.Day, DT.Rows(i).Item("DPO"), CDate(deNaDan.EditValue))
+                DT.Rows(i).Item("DANITOTAL") = DateDiff(DateInterval.Day, DT.Rows(i).Item("DPO"), CDate(deNaDan.EditValue))
                 If DT.Rows(i).Item("DANI") < 0 Then DT.Rows(i).Item("DANI") = 0
                 If DT.Rows(i).Item("DANITOTAL") < 0 Then DT.Rows(i).Item("DANITOTAL") = 0
                 VrstiDanaNaprijed = DT.Rows(i).Item("ID")
@@ -366,6 +368,7 @@ Public Class GKKamataForm
         For i = 0 To DT.Rows.Count - 1
             Dim c_Partner1 As New classPartneri(CStr(DT.Rows(i).Item("PARTNER")))
             ValKamatica = c_Partner1.DogovorenaKamata
+            c_Partner1.Dispose()
             If ValKamatica > maxKamatica Then
                 ValKamatica = maxKamatica
             ElseIf ValKamatica = 0 Then
@@ -376,6 +379,7 @@ Public Class GKKamataForm
             ' A negative agreed rate would give negative interest, which is floored here.
             If DT.Rows(i).Item("KAMATA") < 0D Then DT.Rows(i).Item("KAMATA") = 0D
         Next i
+        cPartner.Dispose()
 
         DT.AcceptChanges()
 
