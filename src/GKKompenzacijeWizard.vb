@@ -58,8 +58,14 @@ Public Class GKKompenzacijeWizard
 
         Dim infoPoruka As String = ""
         Dim jeLiZIP As Boolean = False
-        Dim aBytes() As Byte = bk2.KompenzacijeWizard_GRID(gFirmaGUID, jeLiZIP, infoPoruka)
-        bk2.Close()
+        Dim aBytes() As Byte = Nothing
+        Try
+            aBytes = bk2.KompenzacijeWizard_GRID(gFirmaGUID, jeLiZIP, infoPoruka)
+            bk2.Close()
+        Catch
+            bk2.Abort()
+            Throw
+        End Try
 
         ' A service message means there is no usable data. The grid stays unbound.
         If Not String.IsNullOrEmpty(infoPoruka) Then
@@ -169,9 +175,15 @@ Public Class GKKompenzacijeWizard
         bk2.ClientCredentials.UserName.Password = gAutoLoginPassword
         bk2.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudGK"))
 
-        infoPoruka = bk2.KompenzacijeWizard_Snimi(gFirmaGUID, myDS)
-        myDS.Dispose()
-        bk2.Close()
+        Try
+            infoPoruka = bk2.KompenzacijeWizard_Snimi(gFirmaGUID, myDS)
+            bk2.Close()
+        Catch
+            bk2.Abort()
+            Throw
+        Finally
+            myDS.Dispose()
+        End Try
 
         If Not String.IsNullOrEmpty(infoPoruka) Then
             Call WarningMessage(infoPoruka)
