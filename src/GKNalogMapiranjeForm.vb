@@ -89,7 +89,7 @@ Public Class GKNalogMapiranjeForm
             Dim myExcelFileConAce12 As String _
             = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" _
                & Me.txtDatoteka.Text _
-               & ";Extended Properties='Excel 12.0 Xml;HDR=" & sHeaderInRows & ";'"
+               & ";Extended Properties='Excel 12.0;HDR=" & sHeaderInRows & ";'"
 
             Dim myExcelFileConAce14 As String _
             = "Provider=Microsoft.ACE.OLEDB.14.0;Data Source=" _
@@ -131,6 +131,7 @@ Public Class GKNalogMapiranjeForm
 
 
                 Dim aceDT As New DataTable
+                Try
                 ' Restricting the schema rows to type "TABLE" lists the worksheets and named
                 ' ranges.
                 aceDT = aceCNN.GetOleDbSchemaTable(OleDbSchemaGuid.Tables, New Object() {Nothing, Nothing, Nothing, "TABLE"})
@@ -159,7 +160,9 @@ Public Class GKNalogMapiranjeForm
                 Next
 
 
-                aceCNN.Close()
+                Finally
+                    aceCNN.Close()
+                End Try
             End If
 
             aceCNN.Dispose()
@@ -413,7 +416,7 @@ Public Class GKNalogMapiranjeForm
         Dim myExcelFileConAce12 As String _
                 = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" _
                    & Me.txtDatoteka.Text _
-                   & ";Extended Properties='Excel 12.0 Xml;HDR=" & sHeaderInRows & ";'"
+                   & ";Extended Properties='Excel 12.0;HDR=" & sHeaderInRows & ";'"
 
         Dim myExcelFileConAce14 As String _
                 = "Provider=Microsoft.ACE.OLEDB.14.0;Data Source=" _
@@ -456,6 +459,7 @@ Public Class GKNalogMapiranjeForm
 
 
             Dim aceDT As New DataTable
+            Try
             aceDT = aceCNN.GetOleDbSchemaTable(OleDbSchemaGuid.Tables, New Object() {Nothing, Nothing, Nothing, "TABLE"})
 
             For Each dR In aceDT.Rows
@@ -479,12 +483,14 @@ Public Class GKNalogMapiranjeForm
 
                 adaptUp.Dispose()
 
-                retDS.Tables.Add(DTMapiranje)
+                retDS.Tables.Add(DTMapiranje.Copy())
 
             Next
 
 
-            aceCNN.Close()
+            Finally
+                aceCNN.Close()
+            End Try
         End If
 
         aceCNN.Dispose()
@@ -513,6 +519,12 @@ Public Class GKNalogMapiranjeForm
             ' On a service exception the dialog also stays open, and the callback is not invoked.
             GlobalServiceMessage("GKNalogMapiranjeForm-Snimi", ex.ToString)
             Return
+        Finally
+            Try
+                oCGK.Close()
+            Catch
+                oCGK.Abort()
+            End Try
         End Try
 
         retDS.Dispose()
