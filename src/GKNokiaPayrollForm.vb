@@ -135,6 +135,7 @@ Public Class GKNokiaPayrollForm
 
         Catch eX As Exception
 
+            myCloudAlati.Abort()
             Windows.Forms.Cursor.Current = Cursors.Default
             GlobalServiceMessage("GKNokiaPayrollForm-Procesiraj", eX.ToString)
             Exit Sub
