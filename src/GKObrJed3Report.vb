@@ -21,10 +21,13 @@ Public Class GKObrJed3Report
 
             If Not String.IsNullOrWhiteSpace(errorMsg) Then
                 WarningMessage(errorMsg)
+                SetHourGlass(False)
                 Return
             End If
         Catch e As Exception
+            proxy.Abort()
             GlobalServiceMessage("GKObracunskeJediniceReport", e.ToString)
+            SetHourGlass(False)
             Return
         End Try
 
