@@ -54,12 +54,15 @@ Public Class GKObrJedReport
             service.Close()
 
             If Not String.IsNullOrWhiteSpace(strError) Then
+                Call modPomocneFunkcije.SetHourGlass(False)
                 modPomocneFunkcije.WarningMessage(strError)
                 Exit Sub
             End If
 
 
         Catch ex As Exception
+            service.Abort()
+            Call modPomocneFunkcije.SetHourGlass(False)
             GlobalServiceMessage("GKObracunskeJediniceReport", ex.ToString)
             Exit Sub
         End Try
