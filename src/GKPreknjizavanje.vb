@@ -205,6 +205,7 @@ Public Class GKPreknjizavanje
     Private Sub Izmjeni()
 
         If Not Me.btnIzmjeni.Enabled Then Exit Sub
+        If GView.FocusedRowHandle < 0 Then Exit Sub
         Call ClearFields()
 
         myID = CInt(GView.GetRowCellValue(GView.FocusedRowHandle, colPRE_ID))
@@ -377,8 +378,13 @@ Public Class GKPreknjizavanje
         If Not String.IsNullOrWhiteSpace(Poruka) Then
             If Not myRowNum = Integer.MinValue Then
                 If Not myRowNum < 0 Then
-                    ' A failed save removes the row that Snimi added or changed.
-                    Me.GView.DeleteRow(myRowNum)
+                    ' A failed save removes a row that Snimi added and restores a row that it changed.
+                    Dim myDataRow As DataRow = Me.GView.GetDataRow(myRowNum)
+                    If myDataRow IsNot Nothing AndAlso myDataRow.RowState = DataRowState.Modified Then
+                        myDataRow.RejectChanges()
+                    Else
+                        Me.GView.DeleteRow(myRowNum)
+                    End If
                 End If
             End If
 
@@ -439,6 +445,7 @@ Public Class GKPreknjizavanje
                 End If
 
                 _frmSearch.Close()
+                _frmSearch.Dispose()
             End If
             cKonto.Dispose()
         Else
@@ -474,6 +481,7 @@ Public Class GKPreknjizavanje
                 End If
 
                 _frmSearch.Close()
+                _frmSearch.Dispose()
             End If
             cKonto.Dispose()
         Else
