@@ -17,6 +17,7 @@ Public Class GKRasporedTroskovaForm
         Populate()
 
         isLoading = False
+        Racunaj()
     End Sub
 
     Private Sub Resursi()
@@ -192,8 +193,8 @@ Public Class GKRasporedTroskovaForm
     End Sub
 
     Private Sub Racunaj()
-        ' While Load runs this returns at once. During Populate the totals therefore keep the
-        ' values set there, and amounts are not recomputed from the rule's percentages.
+        ' While Load runs this returns at once. Load calls it again once Populate is done, so
+        ' amounts and totals then follow the applied percentages.
         If isLoading = True Then Exit Sub
         Dim ukupanP As Decimal = 0
         Dim ukupanI As Decimal = 0
@@ -317,7 +318,15 @@ Public Class GKRasporedTroskovaForm
                 If BezPoruke = False Then
                     WarningMessage("Nije ispravna definicija Raspored Iznosa na ovom kontu:" + vbNewLine + myKonto)
                 End If
-                ' Returning here skips the final Racunaj, so the fields stay zeroed.
+                ' Entries applied before the malformed one are cleared, so the fields stay zeroed.
+                For Each c As Object In Me.Controls
+                    If TypeOf c Is DevExpress.XtraEditors.TextEdit Then
+                        If CType(c, DevExpress.XtraEditors.TextEdit).ToolTip = "P" OrElse CType(c, DevExpress.XtraEditors.TextEdit).ToolTip = "I" Then
+                            CType(c, DevExpress.XtraEditors.TextEdit).Text = FormatNumber(0, 2)
+                        End If
+                    End If
+                Next
+                Racunaj()
                 Return False
             End Try
         End If
