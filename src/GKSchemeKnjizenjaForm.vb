@@ -380,13 +380,13 @@ TryAgain:
                 If gYesNo <> 0 Then
                     myRowIndex = Me.GView.FocusedRowHandle
                     If classGKDnevni.BrisiShemuKnjizenja(myID) Then
-                        ' The grid row is removed and focus moved one row up only when the deleted
-                        ' row was not at handle 0 and the view is not empty. Deleting through the
+                        ' The grid row is removed and focus moved one row up, or kept on the first
+                        ' row, when the view is not empty. Deleting through the
                         ' view marks the cache row as deleted.
-                        If myRowIndex > 0 And dvMain.Count > 0 Then
+                        If myRowIndex >= 0 And dvMain.Count > 0 Then
                             Me.GView.DeleteRow(myRowIndex)
-                            Me.GView.SelectRow(myRowIndex - 1)
-                            Me.GView.FocusedRowHandle = myRowIndex - 1
+                            Me.GView.SelectRow(Math.Max(myRowIndex - 1, 0))
+                            Me.GView.FocusedRowHandle = Math.Max(myRowIndex - 1, 0)
                         End If
                     End If
                 End If
@@ -530,6 +530,7 @@ TryAgain:
                 ' through PartnerCallback.
                 If f.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then txt.Text = "" : lbnPartner.Text = "" : e.Cancel = True
                 f.Close()
+                f.Dispose()
             End If
             clPartner.Dispose()
         Else
@@ -577,6 +578,7 @@ TryAgain:
                 ' user must pick an account or leave the field empty.
                 If f.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then isSifrarnikPozvan = False : txt.Text = "" : lbnKonto.Text = "" : txt.ToolTip = String.Empty : e.Cancel = True
                 f.Close()
+                f.Dispose()
             End If
             clKonto.Dispose()
         Else
@@ -608,6 +610,7 @@ TryAgain:
                 f.PosiljalacVrijednost = txt.Text
                 If f.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then isSifrarnikPozvan = False : txt.Text = "" : lbnKontoPDV.Text = "" : txt.ToolTip = String.Empty : e.Cancel = True
                 f.Close()
+                f.Dispose()
             End If
             clKonto.Dispose()
         Else
@@ -639,6 +642,7 @@ TryAgain:
                 f.PosiljalacVrijednost = txt.Text
                 If f.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then isSifrarnikPozvan = False : txt.Text = "" : lbnKontoTroska.Text = "" : txt.ToolTip = String.Empty : e.Cancel = True
                 f.Close()
+                f.Dispose()
             End If
             clKonto.Dispose()
         Else
@@ -670,6 +674,7 @@ TryAgain:
                 f.PosiljalacVrijednost = txt.Text
                 If f.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then isSifrarnikPozvan = False : txt.Text = "" : lbnTrosak2.Text = "" : txt.ToolTip = String.Empty : e.Cancel = True
                 f.Close()
+                f.Dispose()
             End If
             clKonto.Dispose()
         Else
@@ -716,6 +721,7 @@ TryAgain:
                 f.PosiljalacVrijednost = txt.Text
                 If f.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then txt.Text = "" : lbnObrJed.Text = "" : e.Cancel = True
                 f.Close()
+                f.Dispose()
             End If
         Else
             lbnObrJed.Text = ""
@@ -841,7 +847,7 @@ TryAgain:
                 If DT.Columns.Contains("SH_KONTO3") = False Then fString &= "Ne postoji kolona " & vbCrLf
                 If DT.Columns.Contains("SH_PARTNER") = False Then fString &= "Ne postoji kolona " & vbCrLf
 
-                If fString <> "" Then MsgBox(fString, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "UPOZORENJE") : Exit Sub
+                If fString <> "" Then SetHourGlass(False) : MsgBox(fString, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "UPOZORENJE") : Exit Sub
 
                 ' Optional columns are added with values for every row: SH_AKTIVNO and
                 ' SH_ODBITNIPDV get 1, as ClearFields gives a new scheme, SH_OBRJED the result of
@@ -936,6 +942,8 @@ TryAgain:
                     SetHourGlass(False)
                     GlobalServiceMessage("StalnaSredstva_ImportExcel_Novi", ex.ToString)
                     Exit Sub
+                Finally
+                    If s.State = System.ServiceModel.CommunicationState.Faulted Then s.Abort() Else s.Close()
                 End Try
                 ' The cache is reloaded on this thread and the DataView rebuilt so the grid shows
                 ' the imported schemes.
