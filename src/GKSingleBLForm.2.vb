@@ -25,7 +25,8 @@ Partial Public Class GKSingleBLForm
         ' When the unit field is empty it is filled with the first unit for the unit label, so the
         ' cache lookup below has a key.
         If txtObrJed.Text = "" Then txtObrJed.Text = classObrJed.GetObrJedPrvuNasilno(lbnObrJed.Text)
-        gradID = classObrJed.cacheObrJed.Rows.Find(txtObrJed.Text).Item("OJ_GRADID")
+        Dim ojRow As DataRow = classObrJed.cacheObrJed.Rows.Find(txtObrJed.Text)
+        If ojRow IsNot Nothing Then gradID = ojRow.Item("OJ_GRADID")
         ' A zero or negative city id on the unit falls back to the firm's city.
         If gradID <= 0 Then gradID = GetFirma().GradID
 
@@ -165,9 +166,9 @@ Partial Public Class GKSingleBLForm
         If (cbKUF.Checked) Then
             If (LookUpEditShema.EditValue Is Nothing) Then
                 lPorukaNesto = LR(1680, -1) & " " & lblShemaKnjizenja.Text & vbNewLine 'Prazno polje:
-                ' This is a plain assignment, so any messages collected earlier are replaced. Only
-                ' the scheme message is shown, while focus stays on the first field found earlier.
-                lPoruka = lPorukaNesto
+                ' The scheme message is appended to any messages collected earlier, while focus
+                ' stays on the first field found earlier.
+                lPoruka &= lPorukaNesto
                 If getoFokus Is Nothing Then getoFokus = Me.LookUpEditShema
             End If
         End If
@@ -378,7 +379,7 @@ Partial Public Class GKSingleBLForm
                     row("GKM_PDVOsnovicaUlaz") = 0D
                     row("GKM_PDVIznos") = 0D
                     row("GKM_PDVKnjiga") = 0D
-                    row("GKM_SALDO") = iznosRash
+                    row("GKM_SALDO") = -iznosRash
                     row("GKM_VEZNIID") = 0
                     If CType(fGKDnevni.GCC.DataSource, DataTable).Rows.Find(row("GKM_ID")) IsNot Nothing Then
                         row("GKM_ID") = NewIntExt(fGKDnevni.GCC.DataSource)
@@ -419,7 +420,7 @@ Partial Public Class GKSingleBLForm
                         row("GKM_PDVOsnovicaUlaz") = 0D
                         row("GKM_PDVIznos") = 0D
                         row("GKM_PDVKnjiga") = 0D
-                        row("GKM_SALDO") = cePDVIznos.EditValue
+                        row("GKM_SALDO") = -cePDVIznos.EditValue
                         row("GKM_VEZNIID") = 0
                         If CType(fGKDnevni.GCC.DataSource, DataTable).Rows.Find(row("GKM_ID")) IsNot Nothing Then
                             row("GKM_ID") = NewIntExt(fGKDnevni.GCC.DataSource)
@@ -503,7 +504,7 @@ Partial Public Class GKSingleBLForm
                     row("GKM_PDVOsnovicaUlaz") = 0D
                     row("GKM_PDVIznos") = 0D
                     row("GKM_PDVKnjiga") = 0D
-                    row("GKM_SALDO") = ceDuguje.EditValue
+                    row("GKM_SALDO") = -ceDuguje.EditValue
                     ' This links the credit partner line to the debit partner line saved just
                     ' above.
                     row("GKM_VEZNIID") = mojlokalnivezni
@@ -756,6 +757,7 @@ Partial Public Class GKSingleBLForm
                     e.Cancel = True
                 End If
                 f.Close()
+                f.Dispose()
             End If
             cKonta.Dispose()
         Else
@@ -791,6 +793,7 @@ Partial Public Class GKSingleBLForm
                     e.Cancel = True
                 End If
                 f.Close()
+                f.Dispose()
             End If
             cKonta.Dispose()
         Else
@@ -826,6 +829,7 @@ Partial Public Class GKSingleBLForm
                     e.Cancel = True
                 End If
                 cObrJed.Close()
+                cObrJed.Dispose()
             End If
         Else
             lbnObrJed.Text = ""
@@ -861,6 +865,7 @@ Partial Public Class GKSingleBLForm
                     e.Cancel = True
                 End If
                 fPar.Close()
+                fPar.Dispose()
             End If
             Me.cPartner.Dispose()
         End If
