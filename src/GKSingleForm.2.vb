@@ -277,6 +277,7 @@ Partial Public Class GKSingleForm
         End If
 
         If txtProtukonto.Text <> "" Then
+            cKonto.Dispose()
             cKonto = New classKonta(txtProtukonto.Text)
             If cKonto.NazivKonta <> "" Then
                 lbnProtukonto.Text = cKonto.NazivKonta
@@ -478,6 +479,7 @@ Partial Public Class GKSingleForm
                     e.Cancel = True
                 End If
                 fKontni.Close()
+                fKontni.Dispose()
             End If
             cKonto.Dispose()
 
