@@ -47,6 +47,7 @@ Partial Public Class GKSingleForm
                 e.Cancel = True
             End If
             Kontoform.Close()
+            Kontoform.Dispose()
         End If
         ' cKonto is disposed on both the found and the picker paths.
         cKonto.Dispose()
@@ -96,6 +97,7 @@ Partial Public Class GKSingleForm
                 e.Cancel = True
             End If
             objform.Close()
+            objform.Dispose()
         End If
     End Sub
 
@@ -148,6 +150,7 @@ Partial Public Class GKSingleForm
                 e.Cancel = True
             End If
             Partneriform.Close()
+            Partneriform.Dispose()
 
         End If
         ' cPartner is disposed on both the found and the picker paths.
@@ -291,6 +294,7 @@ Partial Public Class GKSingleForm
         objForm.PosiljalacVrijednost = ""
         objForm.ShowDialog(Me)
         objForm.Close()
+        objForm.Dispose()
 
     End Sub
     Private Sub opisKnjizenjaCallback(sifra As String, Opis As String)
