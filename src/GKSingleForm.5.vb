@@ -416,7 +416,10 @@ Partial Public Class GKSingleForm
     ''' </summary>
     Private Sub DaLiPostojiOvaUlaznaFaktura()
         Dim cGK As New classGKSingle(Me, Me.Name)
-        ProvjeraThread = New Threading.Thread(Sub() cGK.DaLiJeVecKnjizenDokument(txtDokument.Text, CDate(deDatumDok.EditValue), txtPartner.Text))
+        Dim sDokument As String = txtDokument.Text
+        Dim dDatumDok As Date = CDate(deDatumDok.EditValue)
+        Dim sPartner As String = txtPartner.Text
+        ProvjeraThread = New Threading.Thread(Sub() cGK.DaLiJeVecKnjizenDokument(sDokument, dDatumDok, sPartner))
         ProvjeraThread.Name = "ProvjeraKalk"
         ProvjeraThread.IsBackground = True
         ProvjeraThread.Start()
