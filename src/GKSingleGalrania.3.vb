@@ -188,6 +188,7 @@ Partial Public Class GKSingleGalrania
             End If
         End If
         If txtProtukonto.Text <> "" Then
+            cKonto.Dispose()
             cKonto = New classKonta(txtProtukonto.Text)
             If cKonto.NazivKonta <> "" Then
                 lbnProtukonto.Text = cKonto.NazivKonta
@@ -417,6 +418,7 @@ Partial Public Class GKSingleGalrania
 
         frmOpcije.ShowDialog(Me)
         frmOpcije.Close()
+        frmOpcije.Dispose()
     End Sub
 
     Private Sub opisKnjizenjaCallback(ByVal sifra As String, ByVal Opis As String)
@@ -488,6 +490,7 @@ Partial Public Class GKSingleGalrania
                 e.Cancel = True
             End If
             frmKonta.Close()
+            frmKonta.Dispose()
         End If
         cKonto.Dispose()
     End Sub
@@ -538,6 +541,7 @@ Partial Public Class GKSingleGalrania
                     e.Cancel = True
                 End If
                 frmKonta.Close()
+                frmKonta.Dispose()
             End If
             cKonto.Dispose()
         Else
@@ -595,6 +599,7 @@ Partial Public Class GKSingleGalrania
                 e.Cancel = True
             End If
             frmObrJed.Close()
+            frmObrJed.Dispose()
         End If
     End Sub
 
