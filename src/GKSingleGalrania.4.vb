@@ -36,6 +36,7 @@ Partial Public Class GKSingleGalrania
                     e.Cancel = True
                 End If
                 FormaZadatuVrijednost.Close()
+                FormaZadatuVrijednost.Dispose()
             End If
             cPartner.Dispose()
         Else
