@@ -81,6 +81,7 @@ Partial Public Class GKSingleReal
     End If
 
     If txtProtukonto.Text <> "" Then
+      cKonto.Dispose()
       cKonto = New classKonta(txtProtukonto.Text)
       If cKonto.NazivKonta <> "" Then
         lbnProtukonto.Text = cKonto.NazivKonta
@@ -306,6 +307,7 @@ Partial Public Class GKSingleReal
             e.Cancel = True
           End If
           fc.Close()
+          fc.Dispose()
         End If
 
         cKonto.Dispose()
@@ -353,6 +355,7 @@ Partial Public Class GKSingleReal
           e.Cancel = True
         End If
         fc.Close()
+        fc.Dispose()
       End If
 
       cKonto.Dispose()
@@ -396,6 +399,7 @@ Partial Public Class GKSingleReal
             e.Cancel = True
           End If
           fc.Close()
+          fc.Dispose()
         End If
       End With
     Else
@@ -431,6 +435,7 @@ Partial Public Class GKSingleReal
           e.Cancel = True
         End If
         fc.Close()
+        fc.Dispose()
       End If
       cPartner.Dispose()
     Else
