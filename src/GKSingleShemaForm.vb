@@ -206,13 +206,13 @@ Public Class GKSingleShemaForm
         End If
         'PARTNER
         If (LookUpEditShema.GetColumnValue("SH_PARTNER") Is Nothing) Then
-            msg = LR(1680, -1) & " " & lblShemaKnjizenja.Text & vbCrLf
+            msg = msg & LR(1680, -1) & " " & lblShemaKnjizenja.Text & vbCrLf
         End If
         If txtPartner.Text = "" Then
-            msg = LR(1680, -1) & " " & lblPartner.Text & vbCrLf
+            msg = msg & LR(1680, -1) & " " & lblPartner.Text & vbCrLf
         End If
         If LookUpVN.EditValue Is Nothing Then
-            msg = LR(176, -1) & vbCrLf
+            msg = msg & LR(176, -1) & vbCrLf
             msg = msg & " - " & lblVN.Text & vbCrLf
             tmpControl = LookUpVN
         End If
@@ -417,6 +417,7 @@ Public Class GKSingleShemaForm
                     lbnObrJed.Text = ""
                 End If
                 frmOEL.Close()
+                frmOEL.Dispose()
             End If
         Else
             lbnObrJed.Text = ""
@@ -449,6 +450,7 @@ Public Class GKSingleShemaForm
                     lbnPartner.Text = ""
                 End If
                 frmP.Close()
+                frmP.Dispose()
             End If
         Else
             lbnPartner.Text = ""
@@ -542,6 +544,7 @@ Public Class GKSingleShemaForm
         frmOEL.PosiljalacVrijednost = ""
         frmOEL.ShowDialog(Me)
         frmOEL.Close()
+        frmOEL.Dispose()
     End Sub
     Private Sub lblOpisKnjizenja_Click(sender As System.Object, e As System.EventArgs) Handles lblOpisKnjizenja.Click
         Dim frmZGK As New OpisiKnjizenjaForm
@@ -550,6 +553,7 @@ Public Class GKSingleShemaForm
         frmZGK.PosiljalacVrijednost = ""
         frmZGK.ShowDialog(Me)
         frmZGK.Close()
+        frmZGK.Dispose()
     End Sub
     Private Sub opisKnjizenjaCallback(sifra As String, Opis As String)
         txtOpisKnjizenja.Text = Opis
@@ -870,7 +874,9 @@ Public Class GKSingleShemaForm
         Dim temp As New classGKSingle(Me, Name)
         ' The check runs on a background thread named ProvjeraKalk. Any finding comes back through
         ' DaLiJeVecKnjizenDokumentCallback.
-        ProvjeraThread = New System.Threading.Thread(New ThreadStart(Sub() temp.DaLiJeVecKnjizenDokument(txtDokument.Text, deDatumDok.EditValue, Partner)))
+        Dim dok As String = txtDokument.Text
+        Dim datumDok As Object = deDatumDok.EditValue
+        ProvjeraThread = New System.Threading.Thread(New ThreadStart(Sub() temp.DaLiJeVecKnjizenDokument(dok, datumDok, Partner)))
         ProvjeraThread.Name = "ProvjeraKalk" : ProvjeraThread.IsBackground = True : ProvjeraThread.Start()
 
     End Sub
