@@ -362,6 +362,8 @@ Private sub btnAutomatski_Click (ByVal sender As Object, ByVal e As System. Even
 
      Me . isLoading =False
 
+     UpdateSummary ()
+
     end sub
 
  Private Function ZatvaranjePrenos () As Boolean
