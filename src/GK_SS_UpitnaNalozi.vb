@@ -137,10 +137,10 @@ Public Class GK_SS_UpitnaNalozi
     End Sub
 
     Private Sub cboGodine_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboGodine.SelectedIndexChanged
+        ' Converting to Integer keeps only a number in this SQL fragment. Text that is not
+        ' numeric throws here.
+        myPERIOD = " AND YEAR(GKM_DATNALOG) = " & CType(cboGodine.Text, Integer)
         If Not isLoading Then
-            ' Converting to Integer keeps only a number in this SQL fragment. Text that is not
-            ' numeric throws here.
-            myPERIOD = " AND YEAR(GKM_DATNALOG) = " & CType(cboGodine.Text, Integer)
             PopulateGrid()
         End If
     End Sub
