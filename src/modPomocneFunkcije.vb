@@ -29,7 +29,7 @@ Partial Module modPomocneFunkcije
         Dim Putanja As String = System.IO.Path.GetTempPath & "\" & DefaultFileNameWithoutExtension & ".xls"
         Dim strCon1000 As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Putanja & ";Extended Properties=""Excel 8.0;"""
         Dim strCon2007ml As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Putanja & ";Extended Properties='Excel 12.0 Xml;HDR=No;'"
-        Dim strCon2007 As String = "Provider=Microsoft.ACE.OLEDB.14.0;Data Source=" & Putanja & ";ExtendedProperties=""Excel 12.0;HDR=YES;"""
+        Dim strCon2007 As String = "Provider=Microsoft.ACE.OLEDB.14.0;Data Source=" & Putanja & ";Extended Properties=""Excel 12.0;HDR=YES;"""
         Dim excelConnection As OleDb.OleDbConnection
         Dim SQLCR As String = ""
         Dim oleCmd As OleDb.OleDbCommand
@@ -268,7 +268,7 @@ Partial Module modPomocneFunkcije
         Dim Putanja As String = System.IO.Path.GetTempPath & "\" & DefaultFileNameWithoutExtension & ".xls"
         Dim strCon1000 As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Putanja & ";Extended Properties=""Excel 8.0;"""
         Dim strCon2007ml As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Putanja & ";Extended Properties='Excel 12.0 Xml;HDR=No;'"
-        Dim strCon2007 As String = "Provider=Microsoft.ACE.OLEDB.14.0;Data Source=" & Putanja & ";ExtendedProperties=""Excel 12.0;HDR=YES;"""
+        Dim strCon2007 As String = "Provider=Microsoft.ACE.OLEDB.14.0;Data Source=" & Putanja & ";Extended Properties=""Excel 12.0;HDR=YES;"""
         Dim excelConnection As OleDb.OleDbConnection = Nothing
         Dim SQLCR As String = ""
         Dim oleCmd As OleDb.OleDbCommand
