@@ -45,7 +45,7 @@ Partial Module modPomocneFunkcije
 
         Dim connStrJET As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & TMPXLS & ";Extended Properties=""Excel 8.0;"""
         Dim connStrACE12 As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & TMPXLS & ";Extended Properties='Excel 12.0 Xml;HDR=YES;'"
-        Dim connStrACE As String = "Provider=Microsoft.ACE.OLEDB.14.0;Data Source=" & TMPXLS & ";ExtendedProperties=""Excel 12.0;HDR=YES;"""
+        Dim connStrACE As String = "Provider=Microsoft.ACE.OLEDB.14.0;Data Source=" & TMPXLS & ";Extended Properties=""Excel 12.0;HDR=YES;"""
         Dim conn As OleDb.OleDbConnection = Nothing
 
         Dim CMDString As String = ""
@@ -260,7 +260,7 @@ Partial Module modPomocneFunkcije
 
         Dim connStrJET As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & TMPXLS & ";Extended Properties=""Excel 8.0;"""
         Dim connStrACE12 As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & TMPXLS & ";Extended Properties='Excel 12.0 Xml;HDR=No;'"
-        Dim connStrACE As String = "Provider=Microsoft.ACE.OLEDB.14.0;Data Source=" & TMPXLS & ";ExtendedProperties=""Excel 12.0;HDR=YES;"""
+        Dim connStrACE As String = "Provider=Microsoft.ACE.OLEDB.14.0;Data Source=" & TMPXLS & ";Extended Properties=""Excel 12.0;HDR=YES;"""
         Dim conn As OleDb.OleDbConnection
         Dim CMDString As String = ""
         Dim cmd As OleDb.OleDbCommand
