@@ -18,7 +18,7 @@ Partial Module modPomocneFunkcije
         Dim Oledb40_Conn_String As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & FileLoc & ";Extended Properties=""Excel 8.0;"""
         ' HDR=YES makes the first worksheet row hold the column names.
         Dim Oledb_Ace12_Conn_String As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & FileLoc & ";Extended Properties='Excel 12.0 Xml;HDR=YES;'"
-        Dim Oledb_Ace14_Conn_String As String = "Provider=Microsoft.ACE.OLEDB.14.0;Data Source=" & FileLoc & ";ExtendedProperties=""Excel 12.0;HDR=YES;"""
+        Dim Oledb_Ace14_Conn_String As String = "Provider=Microsoft.ACE.OLEDB.14.0;Data Source=" & FileLoc & ";Extended Properties=""Excel 12.0;HDR=YES;"""
         Dim oledb_conn As System.Data.OleDb.OleDbConnection = Nothing
         Dim sSql As String = ""
         Dim oledb_command As System.Data.OleDb.OleDbCommand
