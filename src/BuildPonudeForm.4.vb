@@ -338,7 +338,7 @@ Partial Public Class BuildPonudeForm
         cboKooperant.EditValue = Nothing
 
         GCNorme.DataSource = Nothing
-        cboVrsta.EditValue = 0
+        cboVrsta.EditValue = CShort(0)
 
         deDinPocetak.EditValue = Nothing
         deDinKraj.EditValue = Nothing
