@@ -515,8 +515,8 @@ Partial Public Class BuildNormeForm
             ' it, so a rejected insert leaves the grid unchanged.
             DR = Me.GCNorme.DataSource.NewRow
         Else
-            ' An existing row is edited in place before the call, so the grid shows the new values
-            ' even if the service rejects them.
+            ' An existing row is edited in place before the call; a rejected or failed save rolls
+            ' the edit back below.
             DR = Me.GVNorme.GetDataRow(MyRowIndex)
             ' Earlier pending edits are committed first, so after the assignments below the row is
             ' Modified with only this edit pending.
@@ -544,20 +544,24 @@ Partial Public Class BuildNormeForm
             ' Any non-empty reply is treated as a rejection, and the panel stays open for
             ' correction. A numeric reply is a message code, shown translated below.
             If Not String.IsNullOrWhiteSpace(sMsg) AndAlso Not IsNumeric(sMsg) Then
+                If Not IsNew Then DR.RejectChanges()
                 WarningMessage(sMsg)
                 Exit Sub
             End If
         Catch ex1 As Net.WebException
             Client.Abort()
+            If Not IsNew Then DR.RejectChanges()
             GlobalServiceMessage("BuildNormeForm-SnimiNorme", ex1.ToString)
             Exit Sub
         Catch ex2 As Exception
             Client.Abort()
+            If Not IsNew Then DR.RejectChanges()
             WarningMessage(sMsgNo & " " & ex2.ToString)
             Exit Sub
         End Try
 
         If sMsg <> String.Empty Then
+            If Not IsNew Then DR.RejectChanges()
             If IsNumeric(sMsg) Then
                 WarningMessage(LR(CInt(sMsg), -1))
             Else
