@@ -331,4 +331,35 @@ Public Class JobsAlati2Tests
         End Using
     End Sub
 
+    ' The CRM showcases (ALCRMMenu -> ALCRMVitrine -> CRMVitrineForm): V-001 at K1 saved with a note; on the reopened screen
+    ' its edit shows the note and a change of its status keeps it; a new showcase's editor then starts without it.
+    <Fact>
+    Public Sub CrmShowcaseEditShowsAndKeepsItsNote()
+        JobsAlatiTests.Sifre()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim v = JobsAlatiTests.Pokreni(Of CRMVitrineForm)(f, f.rpALATI, f.ALCRMVitrine)
+            Klik(v.btnNovi)
+            v.txtVIT_SerBr.Text = "V-001"
+            v.MRUVIT_Status.Text = "Aktivna"
+            v.GLEPartneri.EditValue = "K1"
+            v.txtNapomena.Text = "Uz ulaz"
+            Assert.Empty(JobsAlatiTests.TekstoviPoruka(Sub() Klik(v.btnPrintaj)))
+            Klik(v.btnIzlaz)
+            v = JobsAlatiTests.Pokreni(Of CRMVitrineForm)(f, f.rpALATI, f.ALCRMVitrine)
+            v.GView.FocusedRowHandle = v.GView.LocateByValue(0, v.colVIT_SerBr, "V-001")
+            Klik(v.btnIzmjeni)
+            Assert.Equal("Uz ulaz", v.txtNapomena.Text)
+            v.MRUVIT_Status.Text = "Na servisu"
+            Assert.Empty(JobsAlatiTests.TekstoviPoruka(Sub() Klik(v.btnPrintaj)))
+            Klik(v.btnNovi)
+            Assert.Equal("", v.txtNapomena.Text)
+            Klik(v.btnIzlaz)
+            Klik(v.btnIzlaz)
+            v = JobsAlatiTests.Pokreni(Of CRMVitrineForm)(f, f.rpALATI, f.ALCRMVitrine)
+            Assert.Equal("Na servisu|Uz ulaz", v.GView.GetRowCellValue(0, v.colVIT_Status) & "|" & v.GView.GetRowCellValue(0, v.colVIT_Napomena))
+            Klik(v.btnIzlaz)
+        End Using
+    End Sub
+
 End Class
