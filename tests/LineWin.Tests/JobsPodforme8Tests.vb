@@ -445,4 +445,19 @@ Public Class JobsPodforme8Tests
         End Try
     End Sub
 
+    ' AL "CRM" -> CRMForm: partner K1 has no e-mail address; its customer's and its supplier's card by e-mail (context
+    ' menu) each warn of the missing address and send nothing.
+    <Fact>
+    Public Sub CrmCardByEmailOfAPartnerWithoutAnAddressWarns()
+        CrmPodaci()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim c = JobsAlatiTests.Ucitaj(JobsServisTests.Pokreni(Of CRMForm)(f, f.rpALATI, f.ALCRM))
+            c.GVPartneri.FocusedRowHandle = c.GVPartneri.LocateByValue(0, c.colP_SIFRA, "K1")
+            Assert.Equal(1, ZatvoriPoruke(Sub() c.cm_Partneri_Email_Kartica_Kupca.PerformClick()))
+            Assert.Equal(1, ZatvoriPoruke(Sub() c.cm_Partneri_Email_Kartica_Dobavljaca.PerformClick()))
+            c.Close()
+        End Using
+    End Sub
+
 End Class
