@@ -79,7 +79,7 @@ Public Class PartneriMapiranjeForm
             ' HDR=Yes makes the first sheet row the column names, and these names are what LBExcel
             ' shows and sExcel refers to.
             Dim connACE12 As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & txtDatoteka.Text & ";Extended Properties='Excel 12.0 Xml;HDR=" & hdr & ";'"
-            Dim connACE14 As String = "Provider=Microsoft.ACE.OLEDB.14.0;Data Source=" & txtDatoteka.Text & ";ExtendedProperties=""Excel 12.0;HDR=" & hdr & ";"""
+            Dim connACE14 As String = "Provider=Microsoft.ACE.OLEDB.14.0;Data Source=" & txtDatoteka.Text & ";Extended Properties=""Excel 12.0;HDR=" & hdr & ";"""
 
             Dim myConn As OleDb.OleDbConnection
             If ACE = 0 Then
@@ -226,7 +226,7 @@ Public Class PartneriMapiranjeForm
         Dim hdr As String = "Yes"
         Dim connOLEDB As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & txtDatoteka.Text & ";Extended Properties=""Excel 8.0;"""
         Dim connACE12 As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & txtDatoteka.Text & ";Extended Properties='Excel 12.0 Xml;HDR=" & hdr & ";'"
-        Dim connACE14 As String = "Provider=Microsoft.ACE.OLEDB.14.0;Data Source=" & txtDatoteka.Text & ";ExtendedProperties=""Excel 12.0;HDR=" & hdr & ";"""
+        Dim connACE14 As String = "Provider=Microsoft.ACE.OLEDB.14.0;Data Source=" & txtDatoteka.Text & ";Extended Properties=""Excel 12.0;HDR=" & hdr & ";"""
 
         Dim myConn As OleDb.OleDbConnection
         If ACE = 0 Then
