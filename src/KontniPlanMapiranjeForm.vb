@@ -91,7 +91,7 @@ Public Class KontniPlanMapiranjeForm
                                 ";Extended Properties='Excel 12.0 Xml;HDR=" & hdr & ";'"
 
             Dim ConnectionString14 As String = "Provider=Microsoft.ACE.OLEDB.14.0;Data Source=" + Me.txtDatoteka.Text + _
-                                ";ExtendedProperties=""Excel 12.0;HDR=" & hdr & ";"""
+                                ";Extended Properties=""Excel 12.0;HDR=" & hdr & ";"""
 
             Dim command As OleDb.OleDbCommand
             Dim iConnection As OleDb.OleDbConnection
@@ -293,7 +293,7 @@ Public Class KontniPlanMapiranjeForm
                             ";Extended Properties='Excel 12.0 Xml;HDR=" & hdr & ";'"
 
         Dim ConnectionString14 As String = "Provider=Microsoft.ACE.OLEDB.14.0;Data Source=" + Me.txtDatoteka.Text + _
-                            ";ExtendedProperties=""Excel 12.0;HDR=" & hdr & ";"""
+                            ";Extended Properties=""Excel 12.0;HDR=" & hdr & ";"""
 
         Dim command As OleDb.OleDbCommand
         Dim iConnection As OleDb.OleDbConnection
