@@ -105,12 +105,12 @@ Partial Public Class CjenDobavBeldeliaForm
             mojOriginalBroj = gvCijene.GetFocusedRowCellValue(colART_ORGBROJ)
             Dim sFilter As String = ""
             If Not String.IsNullOrWhiteSpace(mojOriginalBroj) Then
-                sFilter = "(CD_ORGBROJ='" & mojOriginalBroj & "')"
+                sFilter = "(CD_ORGBROJ='" & mojOriginalBroj.Replace("'", "''") & "')"
             End If
             If String.IsNullOrWhiteSpace(sFilter) Then
-                sFilter = "(CD_SIFRA='" & gvCijene.GetFocusedRowCellValue(colSKC_SIFRA) & "')"
+                sFilter = "(CD_SIFRA='" & Convert.ToString(gvCijene.GetFocusedRowCellValue(colSKC_SIFRA)).Replace("'", "''") & "')"
             Else
-                sFilter = sFilter & "OR (CD_SIFRA='" & gvCijene.GetFocusedRowCellValue(colSKC_SIFRA) & "')"
+                sFilter = sFilter & "OR (CD_SIFRA='" & Convert.ToString(gvCijene.GetFocusedRowCellValue(colSKC_SIFRA)).Replace("'", "''") & "')"
             End If
             drDataView = New DataView(puniCjenovnikDobavljacaDT, sFilter, "Dobavljac", DataViewRowState.CurrentRows)
             dvCjeneKodDobavljaca = drDataView
@@ -145,12 +145,12 @@ Partial Public Class CjenDobavBeldeliaForm
         mojOriginalBroj = gvCijene.GetFocusedRowCellValue(colART_ORGBROJ)
         Dim sFilter As String = ""
         If Not String.IsNullOrWhiteSpace(mojOriginalBroj) Then
-            sFilter = "(CD_ORGBROJ='" & mojOriginalBroj & "')"
+            sFilter = "(CD_ORGBROJ='" & mojOriginalBroj.Replace("'", "''") & "')"
         End If
         If String.IsNullOrWhiteSpace(sFilter) Then
-            sFilter = "(CD_SIFRA='" & gvCijene.GetFocusedRowCellValue(colSKC_SIFRA) & "')"
+            sFilter = "(CD_SIFRA='" & Convert.ToString(gvCijene.GetFocusedRowCellValue(colSKC_SIFRA)).Replace("'", "''") & "')"
         Else
-            sFilter = sFilter & "OR (CD_SIFRA='" & gvCijene.GetFocusedRowCellValue(colSKC_SIFRA) & "')"
+            sFilter = sFilter & "OR (CD_SIFRA='" & Convert.ToString(gvCijene.GetFocusedRowCellValue(colSKC_SIFRA)).Replace("'", "''") & "')"
         End If
         drDataView = New DataView(puniCjenovnikDobavljacaDT, sFilter, "Dobavljac", DataViewRowState.CurrentRows)
         dvCjeneKodDobavljaca = drDataView
@@ -208,7 +208,7 @@ Partial Public Class CjenDobavBeldeliaForm
     Private Sub cm_Opening(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cm.Opening
         Dim moja As String
         Dim cControl As ColumnView = GControl.FocusedView
-        moja = NullToPrazno(cControl.GetRowCellValue(cControl.FocusedRowHandle, colCD_SIFRA).ToString)
+        moja = NullToPrazno(Convert.ToString(cControl.GetRowCellValue(cControl.FocusedRowHandle, colCD_SIFRA)))
         ' Linking and unlinking are available only when gOnlineOffLine is 1.
         If gOnlineOffLine = 1 Then
             If moja = "" Then
@@ -225,6 +225,7 @@ Partial Public Class CjenDobavBeldeliaForm
         Else
             cm_SetovanjeArtikla.Enabled = False
             cm_UparivanjeSifre.Enabled = False
+            cm_RazduziParSifri.Enabled = False
         End If
     End Sub
 
@@ -283,9 +284,11 @@ Partial Public Class CjenDobavBeldeliaForm
         If gvCjeneDobavljaca.GetFocusedRowCellValue(colCD_FIKSNANC) <> "0" Then
             If oPopustZaNC < UlaznaCijenaBezPDVa Then
                 gvCjeneDobavljaca.SetFocusedRowCellValue(colCD_NCNETO, oPopustZaNC)
-                MP_Mzz = gvCjeneDobavljaca.GetFocusedRowCellValue(colCD_CIJENABEZ)
-                MPC = gvCjeneDobavljaca.GetFocusedRowCellValue(colCD_CIJENASA)
+            Else
+                oPopustZaNC = UlaznaCijenaBezPDVa
             End If
+            MP_Mzz = gvCjeneDobavljaca.GetFocusedRowCellValue(colCD_CIJENABEZ)
+            MPC = gvCjeneDobavljaca.GetFocusedRowCellValue(colCD_CIJENASA)
         Else
             gvCjeneDobavljaca.SetFocusedRowCellValue(colCD_NCNETO, oPopustZaNC)
             gvCjeneDobavljaca.SetFocusedRowCellValue(colCD_POPUSTPOS, mojPop.PopustUkupno)
