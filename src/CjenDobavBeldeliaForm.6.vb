@@ -44,7 +44,7 @@ Partial Public Class CjenDobavBeldeliaForm
         gvCjeneDobavljaca.SortInfo.ClearAndAddRange(New GridColumnSortInfo() {New GridColumnSortInfo(colCD_ORGBROJ, DevExpress.Data.ColumnSortOrder.Ascending)})
         gvCjeneDobavljaca.BeginUpdate()
         gvCjeneDobavljaca.ClearColumnsFilter()
-        gvCjeneDobavljaca.SetRowCellValue(GridControl.NewItemRowHandle, colCD_ORGBROJ, OriginalBroj)
+        gvCjeneDobavljaca.SetRowCellValue(GridControl.AutoFilterRowHandle, colCD_ORGBROJ, OriginalBroj)
         gvCjeneDobavljaca.EndUpdate()
         ' With "%" already selected the grid holds every supplier, so only the progress state is
         ' reset here. The count is taken from the whole data table, not from the filtered rows.
@@ -106,8 +106,8 @@ Partial Public Class CjenDobavBeldeliaForm
                 gvCjeneDobavljaca.SortInfo.ClearAndAddRange(New GridColumnSortInfo() {New GridColumnSortInfo(colCD_KATBR, DevExpress.Data.ColumnSortOrder.Ascending)})
                 gvCjeneDobavljaca.BeginUpdate()
                 gvCjeneDobavljaca.ClearColumnsFilter()
-                gvCjeneDobavljaca.SetRowCellValue(GridControl.NewItemRowHandle, colCD_KATBR, DR("CD_KATBR"))
-                gvCjeneDobavljaca.SetRowCellValue(GridControl.NewItemRowHandle, colDobavljac, DR("Dobavljac"))
+                gvCjeneDobavljaca.SetRowCellValue(GridControl.AutoFilterRowHandle, colCD_KATBR, DR("CD_KATBR"))
+                gvCjeneDobavljaca.SetRowCellValue(GridControl.AutoFilterRowHandle, colDobavljac, DR("Dobavljac"))
                 gvCjeneDobavljaca.EndUpdate()
                 If cboIzborDobavljaca.EditValue = "%" Then
                     SetHourGlass(False)
@@ -337,6 +337,7 @@ Partial Public Class CjenDobavBeldeliaForm
                 End If
             End If
         Catch ex As Exception
+            svc.Abort()
             GlobalServiceMessage("cm5_AktivirajArtikal", ex.ToString)
         End Try
 
