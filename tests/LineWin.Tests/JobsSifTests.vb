@@ -726,4 +726,28 @@ Public Class JobsSifTests
         Assert.Equal("6590", Polje(classNaciniPlacanja.cacheNaciniPlacanja, "NP_NAZIV", "Visa kartica", "NP_PROVIZIJAKONTO"))
     End Sub
 
+    ' A new customs tariff whose code is an existing one with spaces ("84 71" beside 8471) is refused with a warning,
+    ' and the existing tariff keeps its name.
+    <Fact>
+    Public Sub CarinskeTarifeRefusesANewCodeThatIsAnExistingOneWithSpaces()
+        Using f = Glavna()
+            classCarinskeTarife.QueueCarinskeTarife(1)
+            Dim c = OtvoriSa(Of CarinskeTarifeForm)(f, f.rpSIF, f.SIFCarinskeTarife)
+            Klik(c.btnNovi)
+            c.txtCT_ID.Text = "8471"
+            c.txtCT_NAZIV.Text = "Racunari"
+            c.ceCT_STOPA.EditValue = 5D
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(c.btnPrintaj)))
+            Klik(c.btnNovi)
+            c.txtCT_ID.Text = "84 71"
+            c.txtCT_NAZIV.Text = "Monitori"
+            c.ceCT_STOPA.EditValue = 10D
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(c.btnPrintaj)))
+            Klik(c.btnIzlaz)
+            Sacekaj()
+        End Using
+        classCarinskeTarife.QueueCarinskeTarife(1)
+        Assert.Equal("Racunari", Polje(classCarinskeTarife.cacheCarinskeTarife, "CT_ID", "8471", "CT_NAZIV"))
+    End Sub
+
 End Class
