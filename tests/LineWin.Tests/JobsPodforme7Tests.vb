@@ -182,4 +182,38 @@ Public Class JobsPodforme7Tests
         End Try
     End Sub
 
+    ' VP price list -> option 13 -> CjenovnikLabeleForm: every article moved to the print list, then "add" with no
+    ' article left in the list adds nothing and the print list keeps both.
+    <Fact>
+    Public Sub PriceListLabelsAddWithNoArticleLeftAddsNothing()
+        JobsAlatiTests.Sifre()
+        ' The till PLU of each article, which the labels' list reads.
+        For Each a In {({"A1", 101}), ({"A2", 102}), ({"A3", 103})}
+            Dim r = classArtikal.cacheArtikli.Rows.Cast(Of DataRow)().Single(Function(x) CStr(x("ART_SIFRA")) = CStr(a(0)))
+            r("ART_POS_PLUKASE") = a(1)
+            Using c As New classArtikal
+                c.Snimi(r)
+            End Using
+        Next
+        classArtikal.QueueArtikli(1)
+        Dim robno = GL_ROBNO
+        GL_ROBNO = 1
+        Try
+            Using f As New MainForm
+                Dim c = Cjenovnik(f)
+                c.cboOpcije.EditValue = 13S
+                Dim l = Application.OpenForms.OfType(Of CjenovnikLabeleForm)().Single()
+                Assert.True(SacekajDok(Function() l.GView.RowCount = 2))
+                Klik(l.btnAll)
+                Assert.Equal(0, l.GView.RowCount)
+                Klik(l.btnAdd)
+                Assert.Equal(2, l.GVPrint.RowCount)
+                l.Close()
+                ZatvoriPoruke(Sub() c.Close())
+            End Using
+        Finally
+            GL_ROBNO = robno
+        End Try
+    End Sub
+
 End Class
