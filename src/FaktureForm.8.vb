@@ -573,7 +573,7 @@ Partial Public Class FaktureForm
                     FrmPrintPravni.myDTStavke = CType(GCSta.DataSource, DataTable)
                     FrmPrintPravni.myDTNP = classRMZag.Faktura_NP_Direkt(RMID)
                     FrmPrintPravni.dsPrint = printDS
-                    FrmPrintPravni.SetBFCallback = AddressOf BFCallback
+                    FrmPrintPravni.SetBFCallback = Sub(BF As String) GVZag.SetRowCellValue(GVZag.LocateByValue(0, colRMZ_ID, RMID), colRMZ_BF, BF)
                     FrmPrintPravni.myIsDirect = isDirect
                     FrmPrintPravni.Owner = Me
                     FrmPrintPravni.Show()
