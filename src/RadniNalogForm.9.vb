@@ -98,6 +98,7 @@ Partial Public Class RadniNalogForm
                         ctl.EditValue = String.Empty
                         lbnSifra.Text = String.Empty
                         e.Cancel = True
+                        Exit Sub
                     End If
                 End If
             End With
