@@ -219,6 +219,7 @@ Partial Public Class PrijenosniceForm
                         lbnSifra.Text = String.Empty
 
                         e.Cancel = True
+                        Exit Sub
                     End If
                 End If
             End If
