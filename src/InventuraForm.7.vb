@@ -193,6 +193,7 @@ Partial Public Class InventuraForm
                                 txt.EditValue = String.Empty
                                 lbnSifra.Text = String.Empty
                                 e.Cancel = True
+                                Exit Sub
                             End If
                         End If
                     End If
