@@ -83,6 +83,7 @@ Partial Public Class NivelacijaForm
                             ed.EditValue = String.Empty
                             lbnSifra.Text = String.Empty
                             e.Cancel = True
+                            Exit Sub
                         End If
                     End If
                 End If
