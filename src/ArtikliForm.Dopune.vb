@@ -203,8 +203,10 @@ Partial Public Class ArtikliForm
             imgArtikal.Image = Image.FromStream(ms)
         End If
         imgArtikal.Properties.NullText = LR(2073, -1)
-        If RefreshSlikaThread.IsAlive Then RefreshSlikaThread.Abort()
-        bSlikaPromjenjena = False
+        If RetSifra = _retSifra Then
+            If RefreshSlikaThread.IsAlive Then RefreshSlikaThread.Abort()
+            bSlikaPromjenjena = False
+        End If
     End Sub
 
     ''' <summary>The articles without turnover, painted by GView_RowStyle.</summary>
