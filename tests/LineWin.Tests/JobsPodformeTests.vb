@@ -327,4 +327,30 @@ Public Class JobsPodformeTests
         End Try
     End Sub
 
+    ' "Add several lines" with every row ticked at once (the select-all box): each of the two codes comes as a line of 1.
+    <Fact>
+    Public Sub InvoiceTakesEveryLineTickedAtOnce()
+        Fakture("Sifre")
+        Dim staro = GL_PRO
+        GL_PRO = 1
+        Try
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim fak = CType(Fakture("Otvorena", f, f.rpVP, f.btnVPFakture), FaktureForm)
+                NovaFaktura(fak)
+                KlikBar(fak.btnDodavanjeViseStavki)
+                Dim vise = Application.OpenForms.OfType(Of FaktureDodavanjeViseStavki)().Single()
+                Assert.True(SacekajDok(Function() vise.GV.RowCount = 2))
+                vise.GV.SelectAll()
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(vise.btnNastavi)))
+                Assert.True(vise.IsDisposed)
+                Assert.True(SacekajDok(Function() fak.GVSta.RowCount = 2))
+                Assert.Equal({1D, 1D}, Enumerable.Range(0, 2).Select(Function(i) CDec(fak.GVSta.GetRowCellValue(i, fak.colRMS_IZLAZ))).ToArray())
+                ZatvoriPoruke(Sub() fak.Close())
+            End Using
+        Finally
+            GL_PRO = staro
+        End Try
+    End Sub
+
 End Class
