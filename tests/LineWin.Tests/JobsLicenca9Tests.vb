@@ -151,4 +151,51 @@ Public Class JobsLicenca9Tests
         End Using
     End Sub
 
+    ' A transfer of A1 1 and A2 2 (as above), its serial numbers: S-1 on A1's line, then S-2 twice by 1 on A2's line. The second
+    ' S-2 adds to A2's own row (S-2 2), and A1's S-1 keeps its 1.
+    <Fact>
+    Public Sub TransfersSerialAddedTwiceGoesToItsOwnLine()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim p = Otvori(Of PrijenosniceForm)(f, f.rpVP, f.btnVPPrijenosnice)
+            h = p.Handle
+            JobsPOSTests.Ucitana(p)
+            Assert.True(SacekajDok(Function() p.GCZag.DataSource IsNot Nothing))
+            Klik(p.btnNovoZaglavlje)
+            p.txtBroj.Text = "1"
+            p.deDatum.EditValue = Today
+            p.cboKonto2.EditValue = 4S
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(p.btnSnimiZag)))
+            Assert.True(SacekajDok(Function() p.GVZag.RowCount = 1 AndAlso CInt(p.GVZag.GetFocusedRowCellValue(p.colRMZ_OTAC_ID)) > 0))
+            ZatvoriPoruke(Sub() Klik(p.btnNovaStavka))
+            For Each s In {({"A1", 1D}), ({"A2", 2D})}
+                JobsPOSTests.Unesi(p.txtSifra, CStr(s(0)))
+                p.ceKolicina.EditValue = s(1)
+                JobsPOSTests.Unesi(p.ceKolicina, CStr(s(1)))
+                JobsKnjizenjeTests.Odgovori(Sub() Klik(p.btnSnimiSta))
+            Next
+            Assert.True(SacekajDok(Function() p.GVSta.RowCount = 2 AndAlso Enumerable.Range(0, 2).All(Function(i) CInt(p.GVSta.GetRowCellValue(i, p.colRMS_OTACID)) > 0)))
+            p.cm_SerBrStavke.PerformClick()
+            Dim sb = f.MdiChildren.OfType(Of EvidencijaSerBrPrenosnice)().Single()
+            Dim he = sb.Handle
+            JobsPOSTests.Ucitana(sb)
+            Assert.True(SacekajDok(Function() sb.GVSta.RowCount = 2 AndAlso JobsPOSTests.Polje(Of DataTable)(sb, "dtSerBr2") IsNot Nothing))
+            Dim linija = Sub(sifra As String) sb.GVSta.FocusedRowHandle = sb.GVSta.LocateByValue(0, sb.colRMS_SIFRA, sifra)
+            For Each s In {({"A1", "S-1"}), ({"A2", "S-2"}), ({"A2", "S-2"})}
+                linija(CStr(s(0)))
+                sb.ceSerBrKol.EditValue = 1D
+                Assert.Equal(0, ZatvoriPoruke(Sub()
+                                                  JobsPOSTests.Unesi(sb.txtSerBrSerijski, CStr(s(1)))
+                                                  Klik(sb.btnSerBrPrenesi)
+                                              End Sub))
+            Next
+            Assert.Equal({"S-2|2", ""}, {Brojevi(sb.gvSerBr2), Brojevi(sb.gvSerBr1)})
+            linija("A1")
+            Assert.Equal({"S-1|1", ""}, {Brojevi(sb.gvSerBr2), Brojevi(sb.gvSerBr1)})
+            sb.Close()
+            Sacekaj(5)
+            ZatvoriPoruke(Sub() p.Close())
+        End Using
+    End Sub
+
 End Class
