@@ -177,6 +177,7 @@ Partial Public Class FaktureForm
         ' isLoading keeps the change handlers quiet while the headers reload.
         isLoading = True
         PopulateGridZaglavlja()
+        isLoading = False
     End Sub
 
     Private Sub ArtikalPuniCallBack(ByVal Sifra As String, ByVal KatBr As String, ByVal Naziv As String, JM As String, Vrsta As Short, NazivZaLablu As String, LokacijaOpis As String)
