@@ -882,7 +882,7 @@ Partial Class HotelFakturePovezi
         Me.colPDVKM.OptionsColumn.AllowEdit = False
         Me.colPDVKM.OptionsColumn.AllowFocus = False
         Me.colPDVKM.OptionsFilter.AutoFilterCondition = DevExpress.XtraGrid.Columns.AutoFilterCondition.BeginsWith
-        Me.colPDVKM.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "PDVNE", "{0:0.##}")})
+        Me.colPDVKM.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "PDVKM", "{0:0.##}")})
         '
         'btnIzlaz
         '
