@@ -256,4 +256,29 @@ Public Class JobsFaktureTests
         End Using
     End Sub
 
+    ' A buyer typed on a new invoice whose company account is not in the chart: the account picker opens; cancelling it
+    ' leaves the buyer taken and the account empty (the buyer's check calls the account's with no event to cancel).
+    <Fact>
+    Public Sub BuyerWhoseAccountIsNotInTheChartKeepsTheBuyerWhenThePickerIsCancelled()
+        Sifre()
+        Dim staro = GL_PRO
+        GL_PRO = 1
+        Try
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim fak = Otvorena(f, f.rpVP, f.btnVPFakture)
+                Klik(fak.btnNovoZaglavlje)
+                GetFirma.KontoKupacBHPravno = "2999" : GetFirma.KontoKupacSTPravno = "2999"
+                Dim ok = False
+                Assert.Equal(1, ZatvoriPoruke(Sub() ok = Unesi(fak.txtKupac, "K1")))
+                Assert.True(ok)
+                Assert.Equal({"K1", ""}, {fak.txtKupac.Text, fak.txtKontoPar.Text})
+                ZatvoriPoruke(Sub() fak.Close())
+            End Using
+        Finally
+            GL_PRO = staro
+            OsvjeziMojaFirma(gFirmaGUID)
+        End Try
+    End Sub
+
 End Class
