@@ -290,4 +290,27 @@ Public Class JobsPodforme6Tests
                   End Sub)
     End Sub
 
+    ' The output check: A1 counted as invoiced (2), then a quantity typed with the code box left empty is written to no
+    ' line, so A2 counted as invoiced finishes the check.
+    <Fact>
+    Public Sub OutputCheckWritesAQuantityTypedWithoutACodeToNoLine()
+        NaGlavnoj(Sub(f)
+                      JobsAlatiTests.Faktura(f)
+                      Dim fak = JobsKnjizenjeTests.Fakture(f)
+                      Assert.True(SacekajDok(Function() fak.GVSta.RowCount = 2))
+                      fak.cm_KontrolaIzlaza.PerformClick()
+                      Dim k = f.MdiChildren.OfType(Of FaktureKontrolaIzlaza)().Single()
+                      If k.GCSta.DataSource Is Nothing Then JobsAlatiTests.Ucitaj(k)
+                      Assert.True(JobsAlatiTests.Unesi(k.txtSifraBarkod, "A1"))
+                      Napusti(k.ceKolicina)
+                      k.ceKolicina.Value = 5D
+                      Napusti(k.ceKolicina)
+                      Assert.True(JobsAlatiTests.Unesi(k.txtSifraBarkod, "A2"))
+                      Napusti(k.ceKolicina)
+                      Assert.True(k.btnKontrolaZavrsena.Enabled)
+                      ZatvoriPoruke(Sub() k.Close())
+                      ZatvoriPoruke(Sub() fak.Close())
+                  End Sub)
+    End Sub
+
 End Class
