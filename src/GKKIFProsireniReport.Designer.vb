@@ -641,7 +641,7 @@ Partial Class GKKIFProsireniReport
         Me.XrLabel26.StylePriority.UseFont = False
         Me.XrLabel26.StylePriority.UseTextAlignment = False
         XrSummary5.FormatString = "{0:n2}"
-        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel26.Summary = XrSummary5
         Me.XrLabel26.Text = "XrLabel18"
         Me.XrLabel26.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -659,7 +659,7 @@ Partial Class GKKIFProsireniReport
         Me.XrLabel27.StylePriority.UseFont = False
         Me.XrLabel27.StylePriority.UseTextAlignment = False
         XrSummary6.FormatString = "{0:n2}"
-        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel27.Summary = XrSummary6
         Me.XrLabel27.Text = "XrLabel19"
         Me.XrLabel27.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -677,7 +677,7 @@ Partial Class GKKIFProsireniReport
         Me.XrLabel28.StylePriority.UseFont = False
         Me.XrLabel28.StylePriority.UseTextAlignment = False
         XrSummary7.FormatString = "{0:n2}"
-        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel28.Summary = XrSummary7
         Me.XrLabel28.Text = "XrLabel20"
         Me.XrLabel28.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -695,7 +695,7 @@ Partial Class GKKIFProsireniReport
         Me.XrLabel23.StylePriority.UseFont = False
         Me.XrLabel23.StylePriority.UseTextAlignment = False
         XrSummary8.FormatString = "{0:n2}"
-        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel23.Summary = XrSummary8
         Me.XrLabel23.Text = "XrLabel15"
         Me.XrLabel23.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -713,7 +713,7 @@ Partial Class GKKIFProsireniReport
         Me.XrLabel24.StylePriority.UseFont = False
         Me.XrLabel24.StylePriority.UseTextAlignment = False
         XrSummary9.FormatString = "{0:n2}"
-        XrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel24.Summary = XrSummary9
         Me.XrLabel24.Text = "XrLabel16"
         Me.XrLabel24.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -731,7 +731,7 @@ Partial Class GKKIFProsireniReport
         Me.XrLabel25.StylePriority.UseFont = False
         Me.XrLabel25.StylePriority.UseTextAlignment = False
         XrSummary10.FormatString = "{0:n2}"
-        XrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel25.Summary = XrSummary10
         Me.XrLabel25.Text = "XrLabel17"
         Me.XrLabel25.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
