@@ -158,15 +158,14 @@ Public Class GKZatvaranjeDobVirmani
         Dim title As String = LR(109, -1)
         Dim copyrightWarning As String = My.Application.Info.Copyright
         Dim pageInfo As String = "[Page # of Pages #]"
-        ' The surname must not be empty, or Substring fails.
-        Dim userNameInfo As String = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". "
+        Dim userNameInfo As String = GetUser.Ime + " " + Microsoft.VisualBasic.Left(GetUser.Prezime, 1) + ". "
 
         ' The current date and time are added only when the company setting asks for dates on
         ' documents.
         If GetFirma().DatumNaDokumentima = True Then
-            userNameInfo = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". " + Now()
+            userNameInfo = GetUser.Ime + " " + Microsoft.VisualBasic.Left(GetUser.Prezime, 1) + ". " + Now()
         Else
-            userNameInfo = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". "
+            userNameInfo = GetUser.Ime + " " + Microsoft.VisualBasic.Left(GetUser.Prezime, 1) + ". "
         End If
 
         Dim headerFooter As PageHeaderFooter = TryCast(PrintableComponentLink1.PageHeaderFooter, PageHeaderFooter)
