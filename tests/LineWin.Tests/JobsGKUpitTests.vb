@@ -488,4 +488,34 @@ Public Class JobsGKUpitTests
         End Using
     End Sub
 
+    ' The cash book's period turnover in its report footer sums every line of the period, not only the last page's: 80
+    ' more receipts of 10 in April spread the book over more than one page, and the footer shows 400 + 800 received and
+    ' the March payment of 250 (GKBlagIzvjestajPeriod.Designer: fldPrometPrimitak, fldPrometIzdatak).
+    <Fact>
+    Public Sub BlagajnaFooterGivesThePeriodsTurnoverOfEveryPage()
+        NaloziBlagajne()
+        Knjizi(Enumerable.Range(4, 80).SelectMany(Function(n) {New String() {"20", CStr(n), G, "4", "1", "2040", "", "", "10", "0"}, New String() {"20", CStr(n), G, "4", "1", "6110", "", "", "0", "10"}}).ToArray())
+        classObrJed.QueueObrJed(1)
+        Using f As New MainForm
+            Dim b = Prikazi(Of GKUpitnaBlagajna)(f, f.GKBlagajnaPeriod)
+            Try
+                b.GVKonta.FocusedRowHandle = 0
+                Period(b.deOdDatuma, b.deDodatuma)
+                Using r As New GKBlagIzvjestajPeriod(CStr(b.GVKonta.GetFocusedRowCellValue(b.colKonto)), CDate(b.deOdDatuma.EditValue), CDate(b.deDodatuma.EditValue), False, CStr(b.cboObrJed.EditValue), b.cboObrJed.Text, CStr(b.LookUpValuta.EditValue))
+                    r.CreateDocument()
+                    Assert.True(r.Pages.Count > 1)
+                    Dim svi = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance
+                    Dim zadnja = CType(r.Pages(r.Pages.Count - 1).GetType().GetField("Items", svi).GetValue(r.Pages(r.Pages.Count - 1)), Collections.IEnumerable).Cast(Of Object)().
+                        Select(Function(i) CStr(i.GetType().GetField("Text", svi).GetValue(i))).Where(Function(x) x IsNot Nothing).Select(Function(x) x.Trim()).ToList()
+                    Assert.Contains(FormatNumber(1200, 2), zadnja)
+                    ' The payments' turnover and their total to date both 250.
+                    Assert.Equal(2, zadnja.Where(Function(x) x = FormatNumber(250, 2)).Count())
+                End Using
+            Finally
+                b.Close()
+                b.Dispose()
+            End Try
+        End Using
+    End Sub
+
 End Class
