@@ -518,4 +518,30 @@ Public Class JobsGKUpitTests
         End Using
     End Sub
 
+    ' Invoices of 50 and 100 and one payment of 80: the payment row of the second invoice shows the 30 left of the payment,
+    ' and with the date field set to 31 December of last year the invoice's days run to that date, not to today.
+    <Fact>
+    Public Sub KamataShowsThePaymentsRemainderAndCountsTheDaysToTheChosenDate()
+        Konta({"2110", "Kupci u zemlji", "152"}, {"2040", "Blagajna", "151"}, {"6110", "Prihodi od prodaje", ""})
+        JobsFUPlaTests.NapraviPartnera("P1", "Kupac Jedan", 254)
+        Dim p = CStr(Godina - 1)
+        Knjizi({"10", "6", p, "1", "15", "2110", "P1", "Kupac Jedan", "50", "0"}, {"10", "6", p, "1", "15", "6110", "", "", "0", "50"},
+               {"10", "7", p, "2", "1", "2110", "P1", "Kupac Jedan", "100", "0"}, {"10", "7", p, "2", "1", "6110", "", "", "0", "100"},
+               {"10", "8", p, "3", "1", "2040", "", "", "80", "0"}, {"10", "8", p, "3", "1", "2110", "P1", "Kupac Jedan", "0", "80"})
+        Using f As New MainForm
+            Dim k = Prikazi(Of GKKamataForm)(f, f.gkKupciObracunKamata)
+            Try
+                k.txtPartner.Text = "P1"
+                k.deNaDan.EditValue = New Date(Godina - 1, 12, 31)
+                Klik(k.btnOsvjezi)
+                Dim dt = CType(k.GControl.DataSource, DataTable)
+                Assert.Equal({"0:50:0", "1:50:50", "0:100:70", "1:30:100"}, dt.Rows.Cast(Of DataRow)().Select(Function(x) x("VRSTA") & ":" & CDec(If(CInt(x("VRSTA")) = 0, x("RAC"), x("PLA"))).ToString("0") & ":" & CDec(x("SALDO")).ToString("0")))
+                Assert.Equal(CDec((New Date(Godina - 1, 12, 31) - New Date(Godina - 1, 2, 1)).Days), CDec(dt.Rows(2)("DANI")))
+            Finally
+                k.Close()
+                k.Dispose()
+            End Try
+        End Using
+    End Sub
+
 End Class
