@@ -94,6 +94,7 @@ Partial Public Class GKSingleBLForm
         f.PosiljalacVrijednost = ""
         f.ShowDialog(Me)
         f.Close()
+        f.Dispose()
     End Sub
 
     ''' <summary>The list of organisational units, whole.</summary>
@@ -104,6 +105,7 @@ Partial Public Class GKSingleBLForm
         f.PosiljalacVrijednost = ""
         f.ShowDialog(Me)
         f.Close()
+        f.Dispose()
     End Sub
 
     ''' <summary>The posting descriptions, whole, as the journal entry opens them; the chosen one becomes the description.</summary>
@@ -114,6 +116,7 @@ Partial Public Class GKSingleBLForm
         f.PosiljalacVrijednost = ""
         f.ShowDialog(Me)
         f.Close()
+        f.Dispose()
     End Sub
 
     ''' <summary>A changed VAT amount leaves the base as the rest of the amount (type 152 out, 153 in), as the base editors keep the VAT.</summary>
