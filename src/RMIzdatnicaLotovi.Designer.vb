@@ -279,7 +279,7 @@ Partial Class RMIzdatnicaLotovi
         Me.fldSumStanje.StylePriority.UseFont = False
         Me.fldSumStanje.StylePriority.UseTextAlignment = False
         XrSummary1.FormatString = "{0:n2}"
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.fldSumStanje.Summary = XrSummary1
         Me.fldSumStanje.Text = "fldSumStanje"
         Me.fldSumStanje.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -297,7 +297,7 @@ Partial Class RMIzdatnicaLotovi
         Me.fldSumKol.StylePriority.UseFont = False
         Me.fldSumKol.StylePriority.UseTextAlignment = False
         XrSummary2.FormatString = "{0:n2}"
-        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.fldSumKol.Summary = XrSummary2
         Me.fldSumKol.Text = "fldSumKol"
         Me.fldSumKol.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -750,7 +750,7 @@ Partial Class RMIzdatnicaLotovi
         Me.XrLabel7.StylePriority.UseFont = False
         Me.XrLabel7.StylePriority.UseTextAlignment = False
         XrSummary3.FormatString = "{0:n2}"
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel7.Summary = XrSummary3
         Me.XrLabel7.Text = "XrLabel7"
         Me.XrLabel7.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
