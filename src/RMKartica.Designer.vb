@@ -1475,7 +1475,7 @@ Partial Class RMKartica
         Me.fldSumIzlaz.StylePriority.UseFont = False
         Me.fldSumIzlaz.StylePriority.UseTextAlignment = False
         XrSummary1.FormatString = "{0:n2}"
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.fldSumIzlaz.Summary = XrSummary1
         Me.fldSumIzlaz.Text = "fldSumIzlaz"
         Me.fldSumIzlaz.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -1495,7 +1495,7 @@ Partial Class RMKartica
         Me.fldSumIzlazNV.StylePriority.UseFont = False
         Me.fldSumIzlazNV.StylePriority.UseTextAlignment = False
         XrSummary2.FormatString = "{0:n2}"
-        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.fldSumIzlazNV.Summary = XrSummary2
         Me.fldSumIzlazNV.Text = "fldSumIzlazNV"
         Me.fldSumIzlazNV.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -1515,7 +1515,7 @@ Partial Class RMKartica
         Me.XrLabel39.StylePriority.UseFont = False
         Me.XrLabel39.StylePriority.UseTextAlignment = False
         XrSummary3.FormatString = "{0:n2}"
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel39.Summary = XrSummary3
         Me.XrLabel39.Text = "XrLabel39"
         Me.XrLabel39.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -1535,7 +1535,7 @@ Partial Class RMKartica
         Me.fldSumIzlazVPV.StylePriority.UseFont = False
         Me.fldSumIzlazVPV.StylePriority.UseTextAlignment = False
         XrSummary4.FormatString = "{0:n2}"
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.fldSumIzlazVPV.Summary = XrSummary4
         Me.fldSumIzlazVPV.Text = "fldSumIzlazVPV"
         Me.fldSumIzlazVPV.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -1556,7 +1556,7 @@ Partial Class RMKartica
         Me.XrLabel41.StylePriority.UseFont = False
         Me.XrLabel41.StylePriority.UseTextAlignment = False
         XrSummary5.FormatString = "{0:n2}"
-        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel41.Summary = XrSummary5
         Me.XrLabel41.Text = "XrLabel41"
         Me.XrLabel41.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -1576,7 +1576,7 @@ Partial Class RMKartica
         Me.fldSumIzlazMPV.StylePriority.UseFont = False
         Me.fldSumIzlazMPV.StylePriority.UseTextAlignment = False
         XrSummary6.FormatString = "{0:n2}"
-        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.fldSumIzlazMPV.Summary = XrSummary6
         Me.fldSumIzlazMPV.Text = "fldSumIzlazMPV"
         Me.fldSumIzlazMPV.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -1596,7 +1596,7 @@ Partial Class RMKartica
         Me.fldSumUlaz.StylePriority.UseFont = False
         Me.fldSumUlaz.StylePriority.UseTextAlignment = False
         XrSummary7.FormatString = "{0:n2}"
-        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.fldSumUlaz.Summary = XrSummary7
         Me.fldSumUlaz.Text = "fldSumUlaz"
         Me.fldSumUlaz.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -1616,7 +1616,7 @@ Partial Class RMKartica
         Me.fldSumUlazNV.StylePriority.UseFont = False
         Me.fldSumUlazNV.StylePriority.UseTextAlignment = False
         XrSummary8.FormatString = "{0:n2}"
-        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.fldSumUlazNV.Summary = XrSummary8
         Me.fldSumUlazNV.Text = "fldSumUlazNV"
         Me.fldSumUlazNV.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -1636,7 +1636,7 @@ Partial Class RMKartica
         Me.XrLabel21.StylePriority.UseFont = False
         Me.XrLabel21.StylePriority.UseTextAlignment = False
         XrSummary9.FormatString = "{0:n2}"
-        XrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel21.Summary = XrSummary9
         Me.XrLabel21.Text = "XrLabel21"
         Me.XrLabel21.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -1656,7 +1656,7 @@ Partial Class RMKartica
         Me.fldSumUlazVPV.StylePriority.UseFont = False
         Me.fldSumUlazVPV.StylePriority.UseTextAlignment = False
         XrSummary10.FormatString = "{0:n2}"
-        XrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.fldSumUlazVPV.Summary = XrSummary10
         Me.fldSumUlazVPV.Text = "fldSumUlazVPV"
         Me.fldSumUlazVPV.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -1676,7 +1676,7 @@ Partial Class RMKartica
         Me.XrLabel35.StylePriority.UseFont = False
         Me.XrLabel35.StylePriority.UseTextAlignment = False
         XrSummary11.FormatString = "{0:n2}"
-        XrSummary11.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary11.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel35.Summary = XrSummary11
         Me.XrLabel35.Text = "XrLabel35"
         Me.XrLabel35.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -1696,7 +1696,7 @@ Partial Class RMKartica
         Me.fldSumUlazMPV.StylePriority.UseFont = False
         Me.fldSumUlazMPV.StylePriority.UseTextAlignment = False
         XrSummary12.FormatString = "{0:n2}"
-        XrSummary12.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary12.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.fldSumUlazMPV.Summary = XrSummary12
         Me.fldSumUlazMPV.Text = "fldSumUlazMPV"
         Me.fldSumUlazMPV.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -1730,7 +1730,7 @@ Partial Class RMKartica
         Me.XrLabel17.StylePriority.UseFont = False
         Me.XrLabel17.StylePriority.UseTextAlignment = False
         XrSummary13.FormatString = "{0:n2}"
-        XrSummary13.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary13.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel17.Summary = XrSummary13
         Me.XrLabel17.Text = "XrLabel17"
         Me.XrLabel17.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
