@@ -576,7 +576,7 @@ Partial Class RMKarticeRobeRpt
         Me.XrLabel45.StylePriority.UseTextAlignment = False
         XrSummary3.FormatString = "{0:n2}"
         XrSummary3.IgnoreNullValues = True
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel45.Summary = XrSummary3
         Me.XrLabel45.Text = "XrLabel37"
         Me.XrLabel45.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -598,7 +598,7 @@ Partial Class RMKarticeRobeRpt
         Me.XrLabel46.StylePriority.UseTextAlignment = False
         XrSummary4.FormatString = "{0:n2}"
         XrSummary4.IgnoreNullValues = True
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel46.Summary = XrSummary4
         Me.XrLabel46.Text = "XrLabel36"
         Me.XrLabel46.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -620,7 +620,7 @@ Partial Class RMKarticeRobeRpt
         Me.XrLabel47.StylePriority.UseTextAlignment = False
         XrSummary5.FormatString = "{0:n2}"
         XrSummary5.IgnoreNullValues = True
-        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel47.Summary = XrSummary5
         Me.XrLabel47.Text = "XrLabel35"
         Me.XrLabel47.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -642,7 +642,7 @@ Partial Class RMKarticeRobeRpt
         Me.XrLabel48.StylePriority.UseTextAlignment = False
         XrSummary6.FormatString = "{0:n2}"
         XrSummary6.IgnoreNullValues = True
-        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel48.Summary = XrSummary6
         Me.XrLabel48.Text = "XrLabel34"
         Me.XrLabel48.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -664,7 +664,7 @@ Partial Class RMKarticeRobeRpt
         Me.XrLabel49.StylePriority.UseTextAlignment = False
         XrSummary7.FormatString = "{0:n2}"
         XrSummary7.IgnoreNullValues = True
-        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel49.Summary = XrSummary7
         Me.XrLabel49.Text = "XrLabel43"
         Me.XrLabel49.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -686,7 +686,7 @@ Partial Class RMKarticeRobeRpt
         Me.XrLabel50.StylePriority.UseTextAlignment = False
         XrSummary8.FormatString = "{0:n2}"
         XrSummary8.IgnoreNullValues = True
-        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel50.Summary = XrSummary8
         Me.XrLabel50.Text = "XrLabel42"
         Me.XrLabel50.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -708,7 +708,7 @@ Partial Class RMKarticeRobeRpt
         Me.XrLabel51.StylePriority.UseTextAlignment = False
         XrSummary9.FormatString = "{0:n2}"
         XrSummary9.IgnoreNullValues = True
-        XrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel51.Summary = XrSummary9
         Me.XrLabel51.Text = "XrLabel41"
         Me.XrLabel51.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -730,7 +730,7 @@ Partial Class RMKarticeRobeRpt
         Me.XrLabel52.StylePriority.UseTextAlignment = False
         XrSummary10.FormatString = "{0:n2}"
         XrSummary10.IgnoreNullValues = True
-        XrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel52.Summary = XrSummary10
         Me.XrLabel52.Text = "XrLabel40"
         Me.XrLabel52.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -752,7 +752,7 @@ Partial Class RMKarticeRobeRpt
         Me.XrLabel53.StylePriority.UseTextAlignment = False
         XrSummary11.FormatString = "{0:n2}"
         XrSummary11.IgnoreNullValues = True
-        XrSummary11.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary11.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel53.Summary = XrSummary11
         Me.XrLabel53.Text = "XrLabel39"
         Me.XrLabel53.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -774,7 +774,7 @@ Partial Class RMKarticeRobeRpt
         Me.XrLabel54.StylePriority.UseTextAlignment = False
         XrSummary12.FormatString = "{0:n2}"
         XrSummary12.IgnoreNullValues = True
-        XrSummary12.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary12.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel54.Summary = XrSummary12
         Me.XrLabel54.Text = "XrLabel38"
         Me.XrLabel54.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
