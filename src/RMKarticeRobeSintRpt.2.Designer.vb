@@ -669,7 +669,7 @@ Partial Class RMKarticeRobeSintRpt
         Me.XrLabel8.StylePriority.UsePadding = False
         Me.XrLabel8.StylePriority.UseTextAlignment = False
         XrSummary3.FormatString = "{0:n2}"
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel8.Summary = XrSummary3
         Me.XrLabel8.Text = "XrLabel8"
         Me.XrLabel8.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -691,7 +691,7 @@ Partial Class RMKarticeRobeSintRpt
         Me.XrLabel38.StylePriority.UseTextAlignment = False
         XrSummary4.FormatString = "{0:n2}"
         XrSummary4.IgnoreNullValues = True
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel38.Summary = XrSummary4
         Me.XrLabel38.Text = "XrLabel38"
         Me.XrLabel38.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -713,7 +713,7 @@ Partial Class RMKarticeRobeSintRpt
         Me.XrLabel39.StylePriority.UseTextAlignment = False
         XrSummary5.FormatString = "{0:n2}"
         XrSummary5.IgnoreNullValues = True
-        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel39.Summary = XrSummary5
         Me.XrLabel39.Text = "XrLabel39"
         Me.XrLabel39.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -735,7 +735,7 @@ Partial Class RMKarticeRobeSintRpt
         Me.XrLabel40.StylePriority.UseTextAlignment = False
         XrSummary6.FormatString = "{0:n2}"
         XrSummary6.IgnoreNullValues = True
-        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel40.Summary = XrSummary6
         Me.XrLabel40.Text = "XrLabel40"
         Me.XrLabel40.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -757,7 +757,7 @@ Partial Class RMKarticeRobeSintRpt
         Me.XrLabel41.StylePriority.UseTextAlignment = False
         XrSummary7.FormatString = "{0:n2}"
         XrSummary7.IgnoreNullValues = True
-        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel41.Summary = XrSummary7
         Me.XrLabel41.Text = "XrLabel41"
         Me.XrLabel41.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -779,7 +779,7 @@ Partial Class RMKarticeRobeSintRpt
         Me.XrLabel42.StylePriority.UseTextAlignment = False
         XrSummary8.FormatString = "{0:n2}"
         XrSummary8.IgnoreNullValues = True
-        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel42.Summary = XrSummary8
         Me.XrLabel42.Text = "XrLabel42"
         Me.XrLabel42.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -801,7 +801,7 @@ Partial Class RMKarticeRobeSintRpt
         Me.XrLabel43.StylePriority.UseTextAlignment = False
         XrSummary9.FormatString = "{0:n2}"
         XrSummary9.IgnoreNullValues = True
-        XrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel43.Summary = XrSummary9
         Me.XrLabel43.Text = "XrLabel43"
         Me.XrLabel43.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -823,7 +823,7 @@ Partial Class RMKarticeRobeSintRpt
         Me.XrLabel34.StylePriority.UseTextAlignment = False
         XrSummary10.FormatString = "{0:n2}"
         XrSummary10.IgnoreNullValues = True
-        XrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel34.Summary = XrSummary10
         Me.XrLabel34.Text = "XrLabel34"
         Me.XrLabel34.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -845,7 +845,7 @@ Partial Class RMKarticeRobeSintRpt
         Me.XrLabel35.StylePriority.UseTextAlignment = False
         XrSummary11.FormatString = "{0:n2}"
         XrSummary11.IgnoreNullValues = True
-        XrSummary11.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary11.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel35.Summary = XrSummary11
         Me.XrLabel35.Text = "XrLabel35"
         Me.XrLabel35.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -867,7 +867,7 @@ Partial Class RMKarticeRobeSintRpt
         Me.XrLabel36.StylePriority.UseTextAlignment = False
         XrSummary12.FormatString = "{0:n2}"
         XrSummary12.IgnoreNullValues = True
-        XrSummary12.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary12.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel36.Summary = XrSummary12
         Me.XrLabel36.Text = "XrLabel36"
         Me.XrLabel36.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -889,7 +889,7 @@ Partial Class RMKarticeRobeSintRpt
         Me.XrLabel37.StylePriority.UseTextAlignment = False
         XrSummary13.FormatString = "{0:n2}"
         XrSummary13.IgnoreNullValues = True
-        XrSummary13.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary13.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel37.Summary = XrSummary13
         Me.XrLabel37.Text = "XrLabel37"
         Me.XrLabel37.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
