@@ -896,7 +896,7 @@ Partial Class RMNarucenoIsporucenoReport
         Me.XrLabel28.StylePriority.UseFont = False
         Me.XrLabel28.StylePriority.UseTextAlignment = False
         XrSummary1.FormatString = "{0:n2}"
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel28.Summary = XrSummary1
         Me.XrLabel28.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         '
@@ -916,7 +916,7 @@ Partial Class RMNarucenoIsporucenoReport
         Me.XrLabel29.StylePriority.UseFont = False
         Me.XrLabel29.StylePriority.UseTextAlignment = False
         XrSummary2.FormatString = "{0:n2}"
-        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel29.Summary = XrSummary2
         Me.XrLabel29.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         '
@@ -936,7 +936,7 @@ Partial Class RMNarucenoIsporucenoReport
         Me.XrLabel30.StylePriority.UseFont = False
         Me.XrLabel30.StylePriority.UseTextAlignment = False
         XrSummary3.FormatString = "{0:n2}"
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel30.Summary = XrSummary3
         Me.XrLabel30.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         '
@@ -956,7 +956,7 @@ Partial Class RMNarucenoIsporucenoReport
         Me.XrLabel31.StylePriority.UseFont = False
         Me.XrLabel31.StylePriority.UseTextAlignment = False
         XrSummary4.FormatString = "{0:n2}"
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel31.Summary = XrSummary4
         Me.XrLabel31.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         '
@@ -977,7 +977,7 @@ Partial Class RMNarucenoIsporucenoReport
         Me.XrLabel32.StylePriority.UseFont = False
         Me.XrLabel32.StylePriority.UseTextAlignment = False
         XrSummary5.FormatString = "{0:n2}"
-        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel32.Summary = XrSummary5
         Me.XrLabel32.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         '
@@ -998,7 +998,7 @@ Partial Class RMNarucenoIsporucenoReport
         Me.XrLabel5.StylePriority.UseFont = False
         Me.XrLabel5.StylePriority.UseTextAlignment = False
         XrSummary6.FormatString = "{0:n2}"
-        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel5.Summary = XrSummary6
         Me.XrLabel5.Text = "XrLabel5"
         Me.XrLabel5.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -1045,7 +1045,7 @@ Partial Class RMNarucenoIsporucenoReport
         Me.fldT_Ug.StylePriority.UseFont = False
         Me.fldT_Ug.StylePriority.UseTextAlignment = False
         XrSummary7.FormatString = "{0:n2}"
-        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.fldT_Ug.Summary = XrSummary7
         Me.fldT_Ug.Text = "fldT_Ug"
         Me.fldT_Ug.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -1066,7 +1066,7 @@ Partial Class RMNarucenoIsporucenoReport
         Me.fldT_Na.StylePriority.UseFont = False
         Me.fldT_Na.StylePriority.UseTextAlignment = False
         XrSummary8.FormatString = "{0:n2}"
-        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.fldT_Na.Summary = XrSummary8
         Me.fldT_Na.Text = "fldT_Na"
         Me.fldT_Na.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -1087,7 +1087,7 @@ Partial Class RMNarucenoIsporucenoReport
         Me.fldT_Po.StylePriority.UseFont = False
         Me.fldT_Po.StylePriority.UseTextAlignment = False
         XrSummary9.FormatString = "{0:n2}"
-        XrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.fldT_Po.Summary = XrSummary9
         Me.fldT_Po.Text = "fldT_Po"
         Me.fldT_Po.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -1109,7 +1109,7 @@ Partial Class RMNarucenoIsporucenoReport
         Me.fldT_Is.StylePriority.UseFont = False
         Me.fldT_Is.StylePriority.UseTextAlignment = False
         XrSummary10.FormatString = "{0:n2}"
-        XrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.fldT_Is.Summary = XrSummary10
         Me.fldT_Is.Text = "fldT_Is"
         Me.fldT_Is.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
