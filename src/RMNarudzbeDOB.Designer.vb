@@ -1101,7 +1101,7 @@ Partial Class RMNarudzbeDOB
         Me.fldSumNV.StylePriority.UseFont = False
         Me.fldSumNV.StylePriority.UseTextAlignment = False
         XrSummary4.FormatString = "{0:n2}"
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.fldSumNV.Summary = XrSummary4
         Me.fldSumNV.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         Me.fldSumNV.Visible = False
