@@ -534,7 +534,7 @@ Partial Class RMNivelacijaReport
         Me.XrLabel9.StylePriority.UseFont = False
         Me.XrLabel9.StylePriority.UseTextAlignment = False
         XrSummary18.FormatString = "{0:n2}"
-        XrSummary18.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary18.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel9.Summary = XrSummary18
         Me.XrLabel9.Text = "XrLabel9"
         Me.XrLabel9.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -555,7 +555,7 @@ Partial Class RMNivelacijaReport
         Me.XrLabel2.StylePriority.UseFont = False
         Me.XrLabel2.StylePriority.UseTextAlignment = False
         XrSummary2.FormatString = "{0:n2}"
-        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel2.Summary = XrSummary2
         Me.XrLabel2.Text = "XrLabel2"
         Me.XrLabel2.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -576,7 +576,7 @@ Partial Class RMNivelacijaReport
         Me.XrLabel15.StylePriority.UseFont = False
         Me.XrLabel15.StylePriority.UseTextAlignment = False
         XrSummary19.FormatString = "{0:n2}"
-        XrSummary19.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary19.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel15.Summary = XrSummary19
         Me.XrLabel15.Text = "XrLabel15"
         Me.XrLabel15.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -597,7 +597,7 @@ Partial Class RMNivelacijaReport
         Me.XrLabel16.StylePriority.UseFont = False
         Me.XrLabel16.StylePriority.UseTextAlignment = False
         XrSummary4.FormatString = "{0:n2}"
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel16.Summary = XrSummary4
         Me.XrLabel16.Text = "XrLabel16"
         Me.XrLabel16.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -618,7 +618,7 @@ Partial Class RMNivelacijaReport
         Me.XrLabel17.StylePriority.UseFont = False
         Me.XrLabel17.StylePriority.UseTextAlignment = False
         XrSummary20.FormatString = "{0:n2}"
-        XrSummary20.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary20.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel17.Summary = XrSummary20
         Me.XrLabel17.Text = "XrLabel17"
         Me.XrLabel17.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
