@@ -284,7 +284,7 @@ Partial Class RMPrometSmjeneReport
         Me.XrLabel7.StylePriority.UseTextAlignment = False
         XrSummary1.FormatString = "{0:n2}"
         XrSummary1.IgnoreNullValues = True
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel7.Summary = XrSummary1
         Me.XrLabel7.Text = "XrLabel7"
         Me.XrLabel7.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
