@@ -829,7 +829,7 @@
         Me.fldUkupnoMPV.StylePriority.UseFont = False
         Me.fldUkupnoMPV.StylePriority.UseTextAlignment = False
         XrSummary1.FormatString = "{0:n2}"
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.fldUkupnoMPV.Summary = XrSummary1
         Me.fldUkupnoMPV.Text = "fldUkupnoMPV"
         Me.fldUkupnoMPV.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
