@@ -958,7 +958,7 @@ Partial Class TKVReport
         Me.fldPopust.StylePriority.UseFont = False
         Me.fldPopust.StylePriority.UseTextAlignment = False
         XrSummary8.FormatString = "{0:n2}"
-        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.fldPopust.Summary = XrSummary8
         Me.fldPopust.Text = "fldPopust"
         Me.fldPopust.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -978,7 +978,7 @@ Partial Class TKVReport
         Me.fldRazduzenjeVPV.StylePriority.UseFont = False
         Me.fldRazduzenjeVPV.StylePriority.UseTextAlignment = False
         XrSummary9.FormatString = "{0:n2}"
-        XrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.fldRazduzenjeVPV.Summary = XrSummary9
         Me.fldRazduzenjeVPV.Text = "fldRazduzenjeVPV"
         Me.fldRazduzenjeVPV.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -998,7 +998,7 @@ Partial Class TKVReport
         Me.fldRazduzenjeNV.StylePriority.UseFont = False
         Me.fldRazduzenjeNV.StylePriority.UseTextAlignment = False
         XrSummary10.FormatString = "{0:n2}"
-        XrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.fldRazduzenjeNV.Summary = XrSummary10
         Me.fldRazduzenjeNV.Text = "fldRazduzenjeNV"
         Me.fldRazduzenjeNV.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -1018,7 +1018,7 @@ Partial Class TKVReport
         Me.fldZaduzenjeVPV.StylePriority.UseFont = False
         Me.fldZaduzenjeVPV.StylePriority.UseTextAlignment = False
         XrSummary11.FormatString = "{0:n2}"
-        XrSummary11.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary11.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.fldZaduzenjeVPV.Summary = XrSummary11
         Me.fldZaduzenjeVPV.Text = "c"
         Me.fldZaduzenjeVPV.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -1038,7 +1038,7 @@ Partial Class TKVReport
         Me.fldZaduzenjeNV.StylePriority.UseFont = False
         Me.fldZaduzenjeNV.StylePriority.UseTextAlignment = False
         XrSummary12.FormatString = "{0:n2}"
-        XrSummary12.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary12.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.fldZaduzenjeNV.Summary = XrSummary12
         Me.fldZaduzenjeNV.Text = "fldZaduzenjeNV"
         Me.fldZaduzenjeNV.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
