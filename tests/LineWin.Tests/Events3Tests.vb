@@ -104,4 +104,37 @@ Public Class Events3Tests
         End Using
     End Sub
 
+    ' A statement of layout 8 whose header gives 30,000,000.00 in credit (above the 21,474,836.47 a whole number of
+    ' hundredths can hold as Integer) is read: its totals are shown and no error comes up.
+    <Fact>
+    Public Sub GKImportIzvodaLayout8ReadsAStatementOfThirtyMillion()
+        Dim datoteka = IO.Path.Combine(IO.Path.GetTempPath(), "Izvod8_" & Guid.NewGuid().ToString("N") & ".txt")
+        IO.File.WriteAllText(datoteka, "IZ" & "1610000012345678" & New String(" "c, 39) & "00000000250000000" & "00000003000000000" & "00000002750000000" &
+                             Now.Year & "0305" & New String(" "c, 10) & "00012" & vbCrLf)
+        Dim pravila As New DataTable("Pravila")
+        For Each kolona As String In {"Tip", "DugPot", "iID"}
+            pravila.Columns.Add(kolona, GetType(Integer))
+        Next
+        For Each kolona As String In {"Uslov1", "Konto", "Partner"}
+            pravila.Columns.Add(kolona, GetType(String))
+        Next
+        Try
+            Using f As New GKImportIzvoda()
+                For i = 0 To 8
+                    f.cboBanke.Properties.Items.Add("Izvod " & i)
+                Next
+                f.cboBanke.SelectedIndex = 8
+                GetType(GKImportIzvoda).GetField("pravilaDT", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, pravila)
+                ' The file as Browse gives it, then read as Browse reads it.
+                f.txtDatoteka.Text = datoteka
+                Dim poruke = JobsGKUpitTests.PorukeOd(Sub() GetType(GKImportIzvoda).GetMethod("PrikaziGridNakonOdabiraFajla", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing))
+                Assert.True(poruke.Count = 0, String.Join(Environment.NewLine, poruke))
+                Assert.Equal({30000000D, 2500000D, 27500000D}, {f.lbnUKorist, f.lbnNaTeret, f.lbnSaldo}.Select(Function(l) CDec(l.Text)).ToArray())
+                Assert.Equal("1610000012345678", f.txtRacun.Text)
+            End Using
+        Finally
+            IO.File.Delete(datoteka)
+        End Try
+    End Sub
+
 End Class
