@@ -41,6 +41,11 @@ Public Class JobsGK3Tests
         t.Rows.Add(3, "10", "1", d, "2110", "K1", "EX-1", "EX-1", d, 300, 0, 1977, 0, 0, 0, 300)
         t.Rows.Add(4, "10", "1", d, "2110", "K1", "IN-1", "IN-1", d, 58.5, 0, 1979, 0, 8.5, 0, 50)
         t.Rows.Add(5, "10", "1", d, "2110", "K1", "OS-1", "OS-1", d, 80, 0, 1992, 0, 0, 0, 80)
+        ' Last year's 40 invoices of D1 (UL-1 to UL-40: 117, base 100, VAT 17) on order 20-3, 20 in March and 20 in April.
+        For i = 1 To 40
+            Dim dan = New Date(Today.Year - 1, If(i <= 20, 3, 4), 1 + (i - 1) Mod 20).ToString("yyyy-MM-dd")
+            t.Rows.Add(100 + i, "20", "3", dan, "4320", "D1", "UL-" & i, "UL-" & i, dan, 0, 117, 0, 100, 17, 0, 0)
+        Next
         ds.WriteXml(Path.Combine(folder, "GKStavke.xml"), XmlWriteMode.IgnoreSchema)
         Return folder
     End Function
@@ -108,6 +113,27 @@ Public Class JobsGK3Tests
                                          Assert.Equal({80D, 0D, 0D, 80D}, redovi("OS-1"))
                                      End Using
                                  End Sub)
+        End Using
+    End Sub
+
+    ' The KUF's print of last year's 40 invoices (more than one page) ends with the whole book's totals: with VAT
+    ' 40 x 117 = 4,680.00, without it 4,000.00.
+    <Fact>
+    Public Sub KufPrintOfManyPagesTotalsTheWholeBook()
+        JobsKnjizenjeTests.Sifre()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim k = JobsKnjizenjeTests.Pokreni(Of GKKUFKIFForm)(f, f.rpGK, f.gkKUF)
+            Try
+                Klik(k.btnPrintaj)
+                k.deOdDatuma.EditValue = New Date(Now.Year - 1, 1, 1)
+                k.deDoDatuma.EditValue = New Date(Now.Year - 1, 12, 31)
+                Dim sve = ""
+                JobsFU2Tests.UJeziku(Sub() sve = JobsBezMenija2Tests.TekstPregleda(Sub() Klik(k.btnPrintPrint)))
+                Assert.True(sve.Contains("UL-40") AndAlso sve.Contains(FormatNumber(4680D, 2)) AndAlso sve.Contains(FormatNumber(4000D, 2)), sve)
+            Finally
+                k.Close()
+            End Try
         End Using
     End Sub
 
