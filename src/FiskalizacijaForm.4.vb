@@ -289,9 +289,10 @@ Partial Public Class FiskalizacijaForm
     Private Sub cm_Folder_Click(sender As Object, e As EventArgs) Handles cm_Folder.Click
         Dim myValue As String = ""
 
-        myValue = GView.GetFocusedRowCellValue(colUGOVOR)
+        myValue = NullToPrazno(GView.GetFocusedRowCellValue(colUGOVOR))
         ' The first character of the contract number is dropped, and folders are matched on the
-        ' rest. The value must be at least one character long, because this runs before any Try.
+        ' rest. An empty value opens nothing.
+        If myValue = "" Then Exit Sub
         myValue = myValue.Substring(1)
 
         Dim myPath As String = "Z:\AA-Fiskalizacija 2010\Ugovori po klijentima II krug\Sarajevo\"
@@ -330,7 +331,8 @@ Partial Public Class FiskalizacijaForm
         Dim myValue As String = ""
 
         ' Unlike cm_Folder, the full contract value is matched here, with no character dropped.
-        myValue = GView.GetFocusedRowCellValue(colUGOVOR)
+        myValue = NullToPrazno(GView.GetFocusedRowCellValue(colUGOVOR))
+        If myValue = "" Then Exit Sub
         Dim myPath As String = "Z:\AA-Fiskalizacija 2010\Prekidi ugovora\"
         Try
 
