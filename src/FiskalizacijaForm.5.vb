@@ -104,8 +104,8 @@ Partial Public Class FiskalizacijaForm
 
             Dim PO As classPartneri = New classPartneri(PART)
             ' The first two characters of IBFU select the device model. An IBFU shorter than two
-            ' characters throws here.
-            Dim MJ As String = GView.GetFocusedRowCellValue(colIBFU).ToString.Substring(0, 2)
+            ' characters gives a shorter prefix.
+            Dim MJ As String = VB.Left(GView.GetFocusedRowCellValue(colIBFU).ToString, 2)
 
             ' Prefixes not listed below keep the generic "Tring".
             Dim TMODE As String = "Tring"
@@ -307,6 +307,7 @@ Partial Public Class FiskalizacijaForm
             End If
 
         Catch ex As Exception
+            client1.Abort()
             WarningMessage(ex.ToString)
             R = ""
         End Try
@@ -416,9 +417,9 @@ Partial Public Class FiskalizacijaForm
     Private Sub Brisi()
 
         If Not Me.btnBrisi.Enabled Then Exit Sub
-        ' These are the grid's invalid-row handle and auto-filter-row handle. Neither refers to a
+        ' Negative handles are group rows and the grid's special rows. None refers to a
         ' record.
-        If GView.FocusedRowHandle = Integer.MinValue Or GView.FocusedRowHandle = Integer.MinValue + 2 Then Exit Sub
+        If GView.FocusedRowHandle < 0 Then Exit Sub
 
         Dim R As String = ""
         Dim R2 As String = ""
