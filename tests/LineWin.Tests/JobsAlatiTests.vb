@@ -502,4 +502,36 @@ Public Class JobsAlatiTests
         End Try
     End Sub
 
+
+    ' The automatic invoices' template (ALAutoTemplate -> FaktureSchedule) run daily on every weekday: the header opened
+    ' again on a new screen shows the schedule as weekly, every week, Monday to Friday (not every day, weekends too).
+    <Fact>
+    Public Sub AutomaticInvoiceTemplateOnEveryWeekdayIsSavedAsMondayToFriday()
+        Sifre()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim s = Pokreni(Of FaktureSchedule)(f, f.rpALATI, f.ALAutoTemplate)
+            Assert.True(SacekajDok(Function() s.GCZag.DataSource IsNot Nothing))
+            Klik(s.btnNovoZaglavlje)
+            ZatvoriPoruke(Sub() Unesi(s.txtKupac, "K1"))
+            Unesi(s.txtKontoPar, "2110")
+            Unesi(s.txtObrJed, "1")
+            s.deDatumOd.EditValue = New Date(Today.Year + 1, 3, 3)
+            s.ceBezKrajnjegDatuma.Checked = True
+            s.rgPonavljanje.EditValue = 0
+            s.DnevnoPonavljanje.Controls.OfType(Of RadioButton)().Single(Function(r) r.Text = "Every weekday").Checked = True
+            Dim poruke = TekstoviPoruka(Sub() Klik(s.btnSnimiZag))
+            Assert.True(poruke.Count = 0, String.Join(Environment.NewLine, poruke))
+            Assert.True(SacekajDok(Function() CInt(s.GVZag.GetFocusedRowCellValue(s.colRMZ_ID)) > 0))
+            ZatvoriPoruke(Sub() s.Close())
+            s = Pokreni(Of FaktureSchedule)(f, f.rpALATI, f.ALAutoTemplate)
+            Assert.True(SacekajDok(Function() s.GVZag.RowCount = 1))
+            Klik(s.btnIzmjeniZaglavlje)
+            Assert.Equal(1, CInt(s.rgPonavljanje.EditValue))
+            Assert.Equal({1, CInt(DevExpress.XtraScheduler.WeekDays.WorkDays)}, {s.SedmicnoPonavljanje.RecurrenceInfo.Periodicity, CInt(s.SedmicnoPonavljanje.RecurrenceInfo.WeekDays)})
+            Klik(s.btnOtkaziZag)
+            ZatvoriPoruke(Sub() s.Close())
+        End Using
+    End Sub
+
 End Class
