@@ -124,4 +124,20 @@ Public Class JobsOstalo2Tests
         Directory.Delete(folder, True)
     End Sub
 
+
+    ' The fiscal printer's duplicates (ALATI -> btnPOMFiskalni -> FiskalnePostavkeForm, btnStampatiDuplikat) on an NSC
+    ' printer: a receipt number with a letter is refused with a warning.
+    <Fact>
+    Public Sub ReceiptDuplicateOnNSCRefusesANumberWithALetter()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim s = JobsAlatiTests.Pokreni(Of FiskalnePostavkeForm)(f, f.rpALATI, f.btnPOMFiskalni)
+            s.rgPrinteri.EditValue = CShort(FiskalniPrinter.NSC)
+            s.rgDuplikati.SelectedIndex = 0
+            s.txtBroj.Text = "12a"
+            Assert.Contains("Fiskalnog računa", JobsAlatiTests.TekstoviPoruka(Sub() Klik(s.btnStampatiDuplikat)).Single())
+            s.Close()
+        End Using
+    End Sub
+
 End Class
