@@ -602,6 +602,7 @@ Partial Public Class NormativiForm
                         txt.EditValue = String.Empty            '11.03.2020
                         lbnNaziv.Text = String.Empty
                         e.Cancel = True
+                        Exit Sub
                     End If
                 End If
 
