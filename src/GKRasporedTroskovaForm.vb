@@ -271,9 +271,8 @@ Public Class GKRasporedTroskovaForm
         Prijedlog()
     End Sub
 
-    Private Function Prijedlog(Optional ByVal BezPoruke As Boolean = False) As Boolean
-        Dim res As Boolean = False
-
+    ''' <summary>Sets every percent and amount field to 0.00.</summary>
+    Private Sub NulirajPolja()
         For Each c As Object In Me.Controls
             If TypeOf c Is DevExpress.XtraEditors.TextEdit Then
                 If CType(c, DevExpress.XtraEditors.TextEdit).ToolTip = "P" OrElse CType(c, DevExpress.XtraEditors.TextEdit).ToolTip = "I" Then
@@ -281,6 +280,12 @@ Public Class GKRasporedTroskovaForm
                 End If
             End If
         Next
+    End Sub
+
+    Private Function Prijedlog(Optional ByVal BezPoruke As Boolean = False) As Boolean
+        Dim res As Boolean = False
+
+        NulirajPolja()
 
         Racunaj()
 
@@ -319,13 +324,7 @@ Public Class GKRasporedTroskovaForm
                     WarningMessage("Nije ispravna definicija Raspored Iznosa na ovom kontu:" + vbNewLine + myKonto)
                 End If
                 ' Entries applied before the malformed one are cleared, so the fields stay zeroed.
-                For Each c As Object In Me.Controls
-                    If TypeOf c Is DevExpress.XtraEditors.TextEdit Then
-                        If CType(c, DevExpress.XtraEditors.TextEdit).ToolTip = "P" OrElse CType(c, DevExpress.XtraEditors.TextEdit).ToolTip = "I" Then
-                            CType(c, DevExpress.XtraEditors.TextEdit).Text = FormatNumber(0, 2)
-                        End If
-                    End If
-                Next
+                NulirajPolja()
                 Racunaj()
                 Return False
             End Try
