@@ -101,9 +101,11 @@ Public Class GuestHistoryForm
             dsGost = WS.Historija_PopulateGCGosti(gFirmaGUID)
             WS.Close()
         Catch ex As System.Net.WebException
+            WS.Abort()
             GlobalServiceMessage("GuestHistoryForm-PopulateGCGosti", ex.ToString)
             Exit Sub
         Catch ex As System.Exception
+            WS.Abort()
             WarningMessage(ex.ToString)
             Exit Sub
         End Try
@@ -129,13 +131,15 @@ Public Class GuestHistoryForm
         WS.ClientCredentials.UserName.Password = gAutoLoginPassword
         WS.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudHotel"))
         Try
-            ' On any exception the client is not closed and the method exits before rebinding.
+            ' On any exception the client is aborted and the method exits before rebinding.
             dsHistory = WS.Historija_PopulateCGHistory(gFirmaGUID, gHotel_ObjekatID, P_SIFRA)
             WS.Close()
         Catch ex As System.Net.WebException
+            WS.Abort()
             GlobalServiceMessage("GuestHistoryForm-PopulateCGHisory", ex.ToString)
             Exit Sub
         Catch ex As System.Exception
+            WS.Abort()
             WarningMessage(ex.ToString)
             Exit Sub
         End Try
@@ -281,18 +285,18 @@ Public Class GuestHistoryForm
         Dim extra As String = My.Application.Info.Copyright
         ' DevExpress replaces this placeholder with page numbers when the document is built.
         Dim page As String = "[Page # of Pages #]"
-        Dim userName As String = GetUser().Ime + " " + GetUser.Prezime.Substring(0, 1) + ". "
+        Dim userName As String = GetUser().Ime + " " + GetUser.Prezime.Substring(0, Math.Min(1, GetUser.Prezime.Length)) + ". "
 
         Dim vievFocused As ColumnView = CType(GCGosti.FocusedView, ColumnView)
         Dim P_NAZIV As String = vievFocused.GetRowCellValue(vievFocused.FocusedRowHandle, col_P_NAZIV)
         naslov = Me.Text + " - " + P_NAZIV
 
-        ' Substring(0, 1) throws when Prezime is empty. Now() is appended as text in the current
+        ' An empty Prezime yields no initial. Now() is appended as text in the current
         ' culture's date format.
         If GetFirma().DatumNaDokumentima = True Then
-            userName = GetUser().Ime + " " + GetUser.Prezime.Substring(0, 1) + ". " + Now()
+            userName = GetUser().Ime + " " + GetUser.Prezime.Substring(0, Math.Min(1, GetUser.Prezime.Length)) + ". " + Now()
         Else
-            userName = GetUser().Ime + " " + GetUser.Prezime.Substring(0, 1) + ". "
+            userName = GetUser().Ime + " " + GetUser.Prezime.Substring(0, Math.Min(1, GetUser.Prezime.Length)) + ". "
         End If
 
 
