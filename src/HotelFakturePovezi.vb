@@ -90,9 +90,11 @@ Public Class HotelFakturePovezi
                 Exit Sub
             End If
         Catch ex As Net.WebException
+            cws.Abort()
             GlobalServiceMessage("HotelFakturePovezi-PopulateGridDnevnik", ex.ToString)
             Exit Sub
         Catch ex As Exception
+            cws.Abort()
             WarningMessage(ex.ToString)
             Exit Sub
         End Try
@@ -121,9 +123,11 @@ Public Class HotelFakturePovezi
                 Exit Sub
             End If
         Catch ex As Net.WebException
+            cws.Abort()
             GlobalServiceMessage("HotelFakturePovezi-PopulateGridDnevnik", ex.ToString)
             Exit Sub
         Catch ex As Exception
+            cws.Abort()
             WarningMessage(ex.ToString)
             Exit Sub
         End Try
@@ -160,9 +164,11 @@ Public Class HotelFakturePovezi
                 Exit Sub
             End If
         Catch ex As Net.WebException
+            cws.Abort()
             GlobalServiceMessage("HotelFakturePovezi-btnPovezi_Click", ex.ToString)
             Exit Sub
         Catch ex As Exception
+            cws.Abort()
             WarningMessage(ex.ToString)
             Exit Sub
         End Try
