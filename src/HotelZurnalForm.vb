@@ -170,9 +170,11 @@ Public Class HotelZurnalForm
                 ds.AcceptChanges()
             End If
         Catch ex As System.Net.WebException
+            rm.Abort()
             GlobalServiceMessage("HotelZurnalForm-PopulateGC", ex.ToString)
             Exit Sub
         Catch ex As Exception
+            rm.Abort()
             WarningMessage(ex.ToString)
             Exit Sub
         End Try
@@ -244,8 +246,10 @@ Public Class HotelZurnalForm
                     WarningMessage("retval:" & retVal)
                 End If
             Catch ex As System.Net.WebException
+                rm.Abort()
                 GlobalServiceMessage("ArrivalForm-PromjeniUStatusFaktura", ex.ToString)
             Catch ex As Exception
+                rm.Abort()
                 WarningMessage(ex.ToString)
             End Try
 
@@ -362,9 +366,11 @@ Public Class HotelZurnalForm
                     Exit Sub
                 End If
             Catch ex As System.Net.WebException
+                rm.Abort()
                 GlobalServiceMessage("ArrivalForm-PromjeniUStatusFaktura", ex.ToString)
                 Exit Sub
             Catch ex As Exception
+                rm.Abort()
                 WarningMessage(ex.ToString)
                 Exit Sub
             End Try
@@ -417,9 +423,11 @@ Public Class HotelZurnalForm
                     Exit Sub
                 End If
             Catch ex As System.Net.WebException
+                rm.Abort()
                 GlobalServiceMessage("ArrivalForm-PromjeniUStatusFakture", ex.ToString)
                 Exit Sub
             Catch ex As Exception
+                rm.Abort()
                 WarningMessage(ex.ToString)
                 Exit Sub
             End Try
@@ -576,12 +584,11 @@ Public Class HotelZurnalForm
         Dim footer1 As String = My.Application.Info.Copyright
         ' "[Page # of Pages #]" is a printing-system placeholder filled with page numbers.
         Dim footer2 As String = "[Page # of Pages #]"
-        ' Substring(0, 1) requires the user's surname to have at least one character.
-        Dim footer3 As String = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". "
+        Dim footer3 As String = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". "
         If (GetFirma().DatumNaDokumentima = True) Then
-            footer3 = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". " & Now()
+            footer3 = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". " & Now()
         Else
-            footer3 = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". "
+            footer3 = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". "
         End If
 
         Dim link As DevExpress.XtraPrinting.PrintableComponentLink
@@ -687,6 +694,7 @@ Public Class HotelZurnalForm
         ' Z_ID is read as a string, so an empty cell gives "".
         Z_ID = GView.GetRowCellValue(GView.FocusedRowHandle, colZ_ID)
         If Z_ID = "" Then
+            vr0 = GView.FocusedRowHandle
             GControl.DataSource.Rows.Remove(GView.GetDataRow(vr0))
             If (vr0 > 0) And (GView.RowCount > 0) Then
                 GView.ClearSelection()
@@ -712,9 +720,11 @@ Public Class HotelZurnalForm
                     rm.Zurnal_Brisi(gFirmaGUID, Z_ID)
                     rm.Close()
                 Catch ex As System.Net.WebException
+                    rm.Abort()
                     GlobalServiceMessage("HotelZurnalForm-Brisi", ex.ToString)
                     Exit Sub
                 Catch ex As Exception
+                    rm.Abort()
                     WarningMessage(ex.ToString)
                     Exit Sub
                 End Try
@@ -790,9 +800,11 @@ Public Class HotelZurnalForm
             pStr = rm.Folio_SaldoKonta(gFirmaGUID, gHotel_ObjekatID, Vrsta, pGostID, pGrupaID, pFirmaID, pAgencijaID, pSobaID)
             rm.Close()
         Catch ex As System.Net.WebException
+            rm.Abort()
             GlobalServiceMessage("HotelZurnalForm-Folio", ex.ToString)
             Exit Sub
         Catch ex As Exception
+            rm.Abort()
             WarningMessage(ex.ToString)
             Exit Sub
         End Try
@@ -847,9 +859,11 @@ Public Class HotelZurnalForm
                 Exit Sub
             End If
         Catch ex As System.Net.WebException
+            rm.Abort()
             GlobalServiceMessage("HotelZurnalForm-popup_NaviDan", ex.ToString)
             Exit Sub
         Catch ex As Exception
+            rm.Abort()
             WarningMessage(ex.ToString)
             Exit Sub
         End Try
