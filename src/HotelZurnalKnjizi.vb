@@ -118,10 +118,12 @@ Public Class HotelZurnalKnjizi
             End If
 
         Catch communicationEx As Net.WebException
+            clientBL.Abort()
             GlobalServiceMessage("HotelZurnalKnjizi-Kreiraj", communicationEx.ToString)
             Exit Sub
 
         Catch ex As Exception
+            clientBL.Abort()
             WarningMessage(ex.ToString)
             Exit Sub
         End Try
