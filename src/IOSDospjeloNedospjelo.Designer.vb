@@ -614,7 +614,7 @@ Partial Class IOSDospjeloNedospjelo
         Me.GroupFooter1.HeightF = 139.3333!
         Me.GroupFooter1.Level = 1
         Me.GroupFooter1.Name = "GroupFooter1"
-        Me.GroupFooter1.PageBreak = DevExpress.XtraReports.UI.PageBreak.BeforeBandExceptFirstEntry
+        Me.GroupFooter1.PageBreak = DevExpress.XtraReports.UI.PageBreak.AfterBandExceptLastEntry
         '
         'lblM01A
         '
