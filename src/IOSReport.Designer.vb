@@ -638,7 +638,7 @@ Partial Class IOSReport
         Me.GroupFooter1.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.lblDatumPotpisa2, Me.lblSef2, Me.XrLabel23, Me.XrLabel24, Me.XrLabel21, Me.XrLabel20, Me.XrLabel19, Me.lblOsporavamo, Me.lblSaglasniSmo, Me.lblKorisnik, Me.lblM01AA, Me.lblM01A, Me.XrLabel17, Me.lblMP2, Me.lblMP1, Me.lblDatumPotpisa, Me.lblSef, Me.lblMolimo, Me.XrLabel10, Me.XrLabel9, Me.XrLabel8, Me.lblUkupno})
         Me.GroupFooter1.HeightF = 413.8387!
         Me.GroupFooter1.Name = "GroupFooter1"
-        Me.GroupFooter1.PageBreak = DevExpress.XtraReports.UI.PageBreak.BeforeBandExceptFirstEntry
+        Me.GroupFooter1.PageBreak = DevExpress.XtraReports.UI.PageBreak.AfterBandExceptLastEntry
         '
         'lblDatumPotpisa2
         '
