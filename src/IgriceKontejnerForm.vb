@@ -10,6 +10,10 @@ Public Class IgriceKontejnerForm
     End Sub
     Private Sub btnZatvori_Click(sender As System.Object, e As System.EventArgs) Handles btnZatvori.Click
         BazniPanel.Controls.Remove(myTetris)
+        If myTetris IsNot Nothing Then
+            myTetris.Dispose()
+            myTetris = Nothing
+        End If
         Me.Close()
     End Sub
 
