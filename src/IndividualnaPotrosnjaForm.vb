@@ -568,7 +568,9 @@ Public Class IndividualnaPotrosnjaForm
         Select Case e.KeyCode
 
             Case Keys.Enter
-                Izmjeni()
+                If GVStavke.FocusedRowHandle >= 0 Then
+                    Izmjeni()
+                End If
 
             Case Keys.Delete
                 Brisi()
@@ -726,7 +728,7 @@ Public Class IndividualnaPotrosnjaForm
         Dim Kux As String = ""
         Dim Copyright As String = My.Application.Info.Copyright
         Dim Desno As String = "[Page # of Pages #]"
-        Dim Podnozje As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim Podnozje As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
 
         Dim GV As DevExpress.XtraGrid.Views.Base.ColumnView = CType(GCObjekti.FocusedView, DevExpress.XtraGrid.Views.Base.ColumnView)
         Dim MyBrojID As String = CType(GV.GetRowCellValue(GV.FocusedRowHandle, col_ObjekatID), String)
@@ -734,9 +736,9 @@ Public Class IndividualnaPotrosnjaForm
         PageSubHeader = Me.Text & " - " & MyBrojID
 
         If GetFirma.DatumNaDokumentima Then
-            Podnozje = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now()
+            Podnozje = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now()
         Else
-            Podnozje = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            Podnozje = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         ' The three header and three footer entries fill the left, centre and right slots. "[Page
@@ -810,6 +812,7 @@ Public Class IndividualnaPotrosnjaForm
                 If myRowIndex > 0 And GVStavke.RowCount > 0 Then
                     GVStavke.SelectRow(myRowIndex - 1)
                 End If
+                ButtonsEnabled()
             End If
         End If
 
