@@ -123,10 +123,12 @@ Partial Public Class InventuraForm
     Private Sub Resursi()
         Dim row As DataRow
 
-        ' If the warehouse is not found, SkladVPC keeps its previous value.
+        ' If the warehouse is not found, SkladVPC is reset to 0.
         row = classSklad.cacheSklad.Rows.Find(_Konto)
         If row IsNot Nothing Then
             SkladVPC = Convert.ToInt16(NullToNula(row.Item("SKL_VPC")))
+        Else
+            SkladVPC = 0
         End If
 
         Select Case _vrstaSkladista
@@ -138,11 +140,13 @@ Partial Public Class InventuraForm
                 colRMZ_TKM.Caption = "TKV"
 
                 ' Only wholesale warehouses flagged SKL_VPC = 1 swap retail price entry for
-                ' wholesale price entry. In every other case the editors keep their designer
-                ' state.
+                ' wholesale price entry. In every other case retail price entry is restored.
                 If SkladVPC = 1 Then
                     ceMPC.Enabled = False
                     txtVPC.Enabled = True
+                Else
+                    ceMPC.Enabled = True
+                    txtVPC.Enabled = False
                 End If
 
             Case VrsteSkladista.MaloprodajnoSkladiste
@@ -283,6 +287,8 @@ Partial Public Class InventuraForm
         If myPRIKAZ = 0 Then
 
             btnNovoZaglavlje.Enabled = True
+            btnImportRazlikeCSV.Enabled = True
+            btnExportRazlikeCSV.Enabled = True
 
             ' Header-dependent actions need at least one document. Item-dependent actions need at
             ' least one item.
@@ -330,7 +336,7 @@ Partial Public Class InventuraForm
             btnServisDonosArtikala.Enabled = False
             btnServisSpajanjeKolicina.Enabled = False
             btnServisIzPomDok.Enabled = False
-            ' The CSV import and export buttons are only ever disabled here, never enabled.
+            ' The CSV import and export buttons are disabled in read-only mode.
             btnImportRazlikeCSV.Enabled = False
             btnExportRazlikeCSV.Enabled = False
             If GVSta.RowCount > 0 Then
@@ -472,6 +478,7 @@ Partial Public Class InventuraForm
             ' newly selected warehouse.
             Call PostaviPravo(TLV.FocusedNode.GetValue(TLVSKL_ID))
             _Konto = TLV.FocusedNode.GetDisplayText(TLVSKL_ID)
+            Call Resursi()
             Call PopulateGridZagPrekoKlaseAsync()
         Else
             _Konto = -1
@@ -487,6 +494,7 @@ Partial Public Class InventuraForm
         If isLoading = False Then
             isLoading = True
             _Konto = TLV.FocusedNode.GetDisplayText(TLVSKL_ID)
+            Call Resursi()
             Call PostaviPravo(TLV.FocusedNode.GetValue(TLVSKL_ID))
             Call PopulateGridZagPrekoKlaseAsync()
         End If
