@@ -188,7 +188,9 @@ Partial Public Class InventuraForm
             e.Handled = True
             e.Painter.DrawObject(e.Info)
             Dim rect As Rectangle = e.Bounds
-            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), rect)
+            Using br As New SolidBrush(Color.FromArgb(100, 255, 0, 0))
+                e.Cache.FillRectangle(br, rect)
+            End Using
             ' Shrinking by one pixel keeps the outline's right and bottom edges inside the
             ' indicator bounds.
             rect.Height -= 1
@@ -224,7 +226,9 @@ Partial Public Class InventuraForm
             e.Handled = True
             e.Painter.DrawObject(e.Info)
             Dim rect As Rectangle = e.Bounds
-            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), rect)
+            Using br As New SolidBrush(Color.FromArgb(100, 255, 0, 0))
+                e.Cache.FillRectangle(br, rect)
+            End Using
             rect.Height -= 1
             rect.Width -= 1
             e.Cache.DrawRectangle(Pens.Red, rect)
@@ -346,9 +350,9 @@ Partial Public Class InventuraForm
             Dim myfile As String() = NewDocument.Split("|")
             Dim fileExt = Path.GetExtension(myfile(0).ToString)
 
-            ' The extension match is case-sensitive, so ".PDF" or ".jpeg" get the default flag 5.
-            ' The same mapping appears in UploadIztempCallback, and the two must stay in step.
-            Select Case fileExt
+            ' The extension is matched in lower case, so ".PDF" counts as ".pdf"; ".jpeg" gets the
+            ' default flag 5. The same mapping appears in UploadIztempCallback, and the two must stay in step.
+            Select Case LCase(fileExt)
                 Case ".doc", ".docx"
                     myview.SetFocusedRowCellValue(col_DOCFLAG, 6)
                 Case ".xls", ".xlsx"
@@ -381,6 +385,8 @@ Partial Public Class InventuraForm
         Dim setDocCallback As SetPartnerDelegat = AddressOf UploadIztempCallback
         Dim OpenForm As Form = New DocManUploadTempForm With {.NoviOpis = korisnickiOpis, .Vrsta = 2, .DocID = ZaID, .SetDocCallback = setDocCallback}
         OpenForm.ShowDialog()
+        OpenForm.Dispose()
+        SetHourGlass(False)
 
     End Sub
     Friend Sub UploadIztempCallback(zaID As String, NoviDoc As String)
@@ -392,7 +398,7 @@ Partial Public Class InventuraForm
         Dim fileExt = Path.GetExtension(NoviDoc)
         If I >= 0 Then
 
-            Select Case fileExt
+            Select Case LCase(fileExt)
                 Case ".doc", ".docx"
                     GVZag.SetRowCellValue(I, col_DOCFLAG, 6)
                 Case ".xls", ".xlsx"
