@@ -79,7 +79,7 @@ Partial Public Class InventuraForm
             ' Margin percent is margin divided by purchase price, times 100. For example, NC 80
             ' and margin 20 give 25. It divides the already rounded text values, not the raw
             ' fields. A zero purchase price shows 100 instead of dividing.
-            If .P09_RMS_NC <> 0 Then
+            If CDec(txtNC.Text) <> 0 Then
                 txtMarzaPos.Text = FormatNumber((CDec(txtMarza.Text) / CDec(txtNC.Text)) * 100, gZ + 1)
             Else
                 txtMarzaPos.Text = FormatNumber(100, gZ + 1)
@@ -185,7 +185,7 @@ Partial Public Class InventuraForm
 
             Dim i As Integer
 
-            For i = 0 To GVSta.RowCount - 1
+            For i = 0 To GVSta.DataRowCount - 1
                 ' Create new row in the data table.
                 If GVSta.IsGroupRow(i) = False Then
                     Dim row As DataRow
