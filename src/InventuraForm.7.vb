@@ -51,6 +51,7 @@ Partial Public Class InventuraForm
         tmpNp.VrstaPoziva = VrstaPozivaEnum.Naziv
         tmpNp.ShowDialog(Me)
         tmpNp.Close()
+        tmpNp.Dispose()
     End Sub
     Private Sub NapomenaCalledBack(Napomena As String)
         ' A new note is appended on its own line instead of replacing existing text.
