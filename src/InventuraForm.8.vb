@@ -53,6 +53,7 @@ Partial Public Class InventuraForm
         Dim Linija As String
         Dim vrstice As String()
         Dim DRImport As DataRow
+        Try
         While sr.EndOfStream = False
             Linija = sr.ReadLine()
             ' Header and empty lines are skipped. Any other line needs at least one ';', or
@@ -70,7 +71,9 @@ Partial Public Class InventuraForm
             DRImport("RAZLIKA") = StrToDec(vrstice(1))
             DTImportciSAZaglavljem.Rows.Add(DRImport)
         End While
-        sr.Close()
+        Finally
+            sr.Close()
+        End Try
 
         ' Loops over the items in the grid, not over the file. File codes with no grid item are
         ' ignored.
@@ -205,6 +208,7 @@ Partial Public Class InventuraForm
                 Exit Sub
             End If
         Catch ex As Exception
+            BL.Abort()
             System.Windows.Forms.Cursor.Current = Cursors.Default
             WarningMessage(ex.Message)
             Exit Sub
