@@ -277,7 +277,9 @@ Public Class InventurePeriodicneForm
       e.Handled = True
       e.Painter.DrawObject(e.Info)
       Dim rect As Rectangle = e.Bounds
-      e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), rect)
+      Using xBrush As New SolidBrush(Color.FromArgb(100, 255, 0, 0))
+        e.Cache.FillRectangle(xBrush, rect)
+      End Using
 
       rect.Height -= 1
       rect.Width -= 1
@@ -304,7 +306,9 @@ Public Class InventurePeriodicneForm
       e.Painter.DrawObject(e.Info)
       Dim rect As Rectangle = e.Bounds
 
-      e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), rect)
+      Using xBrush As New SolidBrush(Color.FromArgb(100, 255, 0, 0))
+        e.Cache.FillRectangle(xBrush, rect)
+      End Using
 
       rect.Height -= 1
       rect.Width -= 1
@@ -640,14 +644,19 @@ Public Class InventurePeriodicneForm
     Dim myError As String = ""
 
 
-    myError = classServisiRM.InventurePeriodicneBrisiZag(GVZag.GetFocusedRowCellValue(colINV_DOK), GVZag.GetFocusedRowCellValue(colINV_DATDOK), GVZag.GetFocusedRowCellValue(colINV_SKLADISTE))
+    Dim xRedovi As New System.Collections.Generic.List(Of DataRow)
+    For Each xSelection In xSelRows
+      myError = classServisiRM.InventurePeriodicneBrisiZag(GVZag.GetRowCellValue(xSelection, colINV_DOK), GVZag.GetRowCellValue(xSelection, colINV_DATDOK), GVZag.GetRowCellValue(xSelection, colINV_SKLADISTE))
+      If Not String.IsNullOrEmpty(myError) Then Exit For
+      xRedovi.Add(GVZag.GetDataRow(xSelection))
+    Next
     If Not String.IsNullOrEmpty(myError) Then
       WarningMessage(myError)
-    Else
+    End If
+    If xRedovi.Count > 0 Then
 
-      For Each xSelection In xSelRows
-        i = xSelection
-        dtZag.Rows.Remove(GVZag.GetDataRow(i))
+      For Each xRed As DataRow In xRedovi
+        dtZag.Rows.Remove(xRed)
       Next
 
       GCZag.RefreshDataSource()
@@ -703,13 +712,18 @@ Public Class InventurePeriodicneForm
 
     Dim myError As String = ""
 
-    myError = classServisiRM.InventurePeriodicneBrisiSta(GVSta.GetFocusedRowCellValue(colINV_ID))
+    Dim xRedovi As New System.Collections.Generic.List(Of DataRow)
+    For Each xSelection In xSelRows
+      myError = classServisiRM.InventurePeriodicneBrisiSta(GVSta.GetRowCellValue(xSelection, colINV_ID))
+      If Not String.IsNullOrEmpty(myError) Then Exit For
+      xRedovi.Add(GVSta.GetDataRow(xSelection))
+    Next
     If Not String.IsNullOrEmpty(myError) Then
       WarningMessage(myError)
-    Else
-      For Each xSelection In xSelRows
-        i = xSelection
-        dtSta.Rows.Remove(GVSta.GetDataRow(i))
+    End If
+    If xRedovi.Count > 0 Then
+      For Each xRed As DataRow In xRedovi
+        dtSta.Rows.Remove(xRed)
       Next
 
       GCSta.RefreshDataSource()
@@ -803,12 +817,11 @@ Public Class InventurePeriodicneForm
 
     Dim tmpHeaderLeft As String = My.Application.Info.Copyright
     Dim tmpHeaderRight As String = "[Page # of Pages #]"
-    ' Needs a non-empty surname, since Substring(0, 1) throws on an empty one.
-    Dim tmpFooterLeft As String = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". "
+    Dim tmpFooterLeft As String = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". "
     If GetFirma().DatumNaDokumentima = True Then
-      tmpFooterLeft = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". " & Now
+      tmpFooterLeft = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". " & Now
     Else
-      tmpFooterLeft = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". "
+      tmpFooterLeft = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". "
     End If
 
     Dim pageHeaderFooter1 As PageHeaderFooter = TryCast(PrintableComponent.PageHeaderFooter, PageHeaderFooter)
@@ -833,7 +846,7 @@ Public Class InventurePeriodicneForm
     Dim tbrImeFirme As TextBrick = e.Graph.DrawString(GetFirma().FirmaIme, Color.Black, New RectangleF(0, 0, 150, 25), BorderSide.None)
     tbrImeFirme.Font = New Font("Tahoma", 8.25, FontStyle.Regular)
 
-    rowBrick.StringFormat = New BrickStringFormat(StringAlignment.Near)
+    tbrImeFirme.StringFormat = New BrickStringFormat(StringAlignment.Near)
 
   End Sub
 #End Region
