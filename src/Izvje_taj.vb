@@ -90,11 +90,14 @@ Public Class Izvještaj
         ' The login-before-logout pairing below depends on this sort order.
         dv.Sort = "LOG_USERID,LOG_DATUM_VRIJEME"
         dtTemp = dv.ToTable
+        ' Each run shows only the sessions of the selected range.
+        dtSrc.Clear()
 
         Dim PocVrijeme As DateTime
         Dim DrugiRow As DataRow
         Dim KrajVrijeme As DateTime
         Dim MinutaEvid As Long
+        Dim PocKorisnik As String = Nothing
 
         'Punim Listu Nalog - Vrijeme
         Dim kol As New colDogadjaji
@@ -112,6 +115,7 @@ Public Class Izvještaj
             ' before this row. Each logout is measured against that login.
             If dtTemp.Rows(i).Item("LOG_EVENT") = "Prijava u Program" Then
                 PocVrijeme = dtTemp.Rows(i).Item("LOG_DATUM_VRIJEME")
+                PocKorisnik = dtTemp.Rows(i).Item("LOG_USERID").ToString
             ElseIf dtTemp.Rows(i).Item("LOG_EVENT").ToString.StartsWith("Proknjizen nalog Glavne Knjige") Then
 
                 ' The key is the text after ": " up to the first "-", trimmed and prefixed with
@@ -142,7 +146,12 @@ Public Class Izvještaj
             ElseIf dtTemp.Rows(i).Item("LOG_EVENT") = "Odjava iz Programa" Then
                 KrajVrijeme = dtTemp.Rows(i).Item("LOG_DATUM_VRIJEME")
                 ' DateDiff counts minute boundaries crossed, so 10:59:50 to 11:00:10 gives 1.
-                MinutaEvid = DateDiff(DateInterval.Minute, PocVrijeme, KrajVrijeme)
+                ' A logout with no earlier login of the same user in the range counts as 0 minutes.
+                If String.Equals(PocKorisnik, dtTemp.Rows(i).Item("LOG_USERID").ToString) Then
+                    MinutaEvid = DateDiff(DateInterval.Minute, PocVrijeme, KrajVrijeme)
+                Else
+                    MinutaEvid = 0
+                End If
                 ' This needs the Vrijeme column that Load adds to dtAnaliza, because ToTable
                 ' copies dtAnaliza's columns.
                 dtTemp.Rows(i).Item("Vrijeme") = MinutaEvid
