@@ -157,10 +157,11 @@ Public Class classRealObjekti
 
         Dim success As Boolean = False
 
+        Dim client2 As CloudRealClient = Nothing
         Try
             ' The client is created inside the Try, so a failure building it or resolving the
             ' address is reported and an empty DataSet is returned.
-            Dim client2 As CloudRealClient = New CloudRealClient()
+            client2 = New CloudRealClient()
             client2.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
             client2.ClientCredentials.UserName.Password = gAutoLoginPassword
             client2.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudReal"))
@@ -172,6 +173,9 @@ Public Class classRealObjekti
         Catch ex As Exception
             GlobalServiceMessage("classRealObjekti_PopulateGrid", ex.ToString())
         Finally
+            If Not success AndAlso client2 IsNot Nothing Then
+                client2.Abort()
+            End If
         End Try
 
         Return tblRealObjekti
