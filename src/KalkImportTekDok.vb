@@ -147,7 +147,7 @@ Public Class KalkImportTekDok
         '---
         Dim myErrTekDok As String = ""
         ' Only an empty result refreshes the caller and closes the form. Otherwise the dialog
-        ' stays open and nothing is shown here.
+        ' stays open and the error is shown in a warning box.
         myErrTekDok = classServisiRM.ImportKalkulacija_TekDok(myZagID, txtSadrzaj, mySkladiste, myVS, gNC, gZ, Me.cboProizvodjac.EditValue, myDatum, myValuta)
 
         Cursor.Current = Cursors.Default
@@ -159,6 +159,8 @@ Public Class KalkImportTekDok
 
             '---
             Me.Close()
+        Else
+            Call WarningMessage(myErrTekDok)
         End If
 
     End Sub
