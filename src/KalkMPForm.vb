@@ -109,6 +109,7 @@ Public Class KalkMPForm
             End If
 
         Catch ex As Exception
+            MyCloud3.Abort()
             WarningMessage(ex.ToString)
             Exit Sub
         End Try
@@ -160,7 +161,7 @@ Public Class KalkMPForm
 
         If myLoading = True Then Exit Sub
         ' Racunaj writes cells of the grid itself, which raises this event again. The myChanging
-        ' guard stops that from recursing. Racunaj clears it at the end.
+        ' guard stops that from recursing. It is cleared once Racunaj returns or fails.
         If myChanging = True Then Exit Sub
 
         myChanging = True
@@ -170,11 +171,15 @@ Public Class KalkMPForm
 
         ' Editing MPC derives ZT and margin from it. Editing any other column derives MPC from the
         ' percentages.
-        If e.Column Is colKMP_MPC Then
-            Racunaj(True)
-        Else
-            Racunaj()
-        End If
+        Try
+            If e.Column Is colKMP_MPC Then
+                Racunaj(True)
+            Else
+                Racunaj()
+            End If
+        Finally
+            myChanging = False
+        End Try
 
     End Sub
 
@@ -246,7 +251,7 @@ Public Class KalkMPForm
                     VPC = FMDec(MPCS - IznosPor, gZ)
                     'pretpostavimo da je pos marza 0%, uracunata je u nc
                     ZavP = 0
-                    MarP = FMDec(((VPC - OsnS) / OsnS) * 100, 2)
+                    If OsnS <> 0 Then MarP = FMDec(((VPC - OsnS) / OsnS) * 100, 2)
                     GView.SetFocusedRowCellValue(colKMP_ZAV_POSTO, ZavP)
                     GView.SetFocusedRowCellValue(colKMP_MAR_POSTO, MarP)
                 End If
@@ -270,7 +275,7 @@ Public Class KalkMPForm
                     VPC = FMDec(MPCS - IznosPor, gZ)
                     'pretpostavimo da je pos marza 0%, uracunata je u nc
                     ZavP = 0
-                    MarP = FMDec(((VPC - OsnS) / OsnS) * 100, 2)
+                    If OsnS <> 0 Then MarP = FMDec(((VPC - OsnS) / OsnS) * 100, 2)
                     GView.SetFocusedRowCellValue(colKMP_ZAV_POSTO, ZavP)
                     GView.SetFocusedRowCellValue(colKMP_MAR_POSTO, MarP)
                 End If
