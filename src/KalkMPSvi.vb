@@ -255,6 +255,7 @@ Public Class KalkMPSvi
                 Exit Sub
             End If
         Catch ex As Exception
+            ws.Abort()
             WarningMessage(ex.ToString)
             Exit Sub
         End Try
@@ -273,16 +274,20 @@ Public Class KalkMPSvi
         ' While bulk copy is on, edits are neither recalculated nor marked.
         If ceCopy.Checked Then Exit Sub
         ' Racunaj writes cells of the focused row, which raises this event again; the flag turns
-        ' those nested events into no-ops. It is cleared at the end of Racunaj.
+        ' those nested events into no-ops. It is cleared once Racunaj returns or throws.
         If myChanging Then Exit Sub
         myChanging = True
-        ' Any edited row is marked so that Snimi sends it.
-        GView.SetFocusedRowCellValue(colFFLAG, 1)
-        If e.Column Is colKMP_MPC Then
-            Racunaj(True)
-        Else
-            Racunaj()
-        End If
+        Try
+            ' Any edited row is marked so that Snimi sends it.
+            GView.SetFocusedRowCellValue(colFFLAG, 1)
+            If e.Column Is colKMP_MPC Then
+                Racunaj(True)
+            Else
+                Racunaj()
+            End If
+        Finally
+            myChanging = False
+        End Try
     End Sub
     ''' <summary>
     ''' Marked rows are highlighted so the user can see what Snimi will send.
@@ -363,7 +368,9 @@ Public Class KalkMPSvi
                     ' reset to 0 so that the margin alone explains the gap. Example: MPC 11.70,
                     ' tariff 17, base 8 gives tax 1.70, VPC 10.00 and margin (10 - 8) / 8 * 100 =
                     ' 25.00.
-                    tmpMARZA = FMDec(((tmpVPC - tmpOSNOVICA) / tmpOSNOVICA) * 100, 2)
+                    If tmpOSNOVICA <> 0 Then
+                        tmpMARZA = FMDec(((tmpVPC - tmpOSNOVICA) / tmpOSNOVICA) * 100, 2)
+                    End If
 
                     ' podesi autocalc
                     GView.SetFocusedRowCellValue(colKMP_ZAV_POSTO, tmpZASTITNI)
@@ -400,7 +407,9 @@ Public Class KalkMPSvi
 
                     ' zastitna marza, marza
                     tmpZASTITNI = 0
-                    tmpMARZA = FMDec(((tmpVPC - tmpOSNOVICA) / tmpOSNOVICA) * 100, 2)
+                    If tmpOSNOVICA <> 0 Then
+                        tmpMARZA = FMDec(((tmpVPC - tmpOSNOVICA) / tmpOSNOVICA) * 100, 2)
+                    End If
 
                     ' podesi autocalc
                     GView.SetFocusedRowCellValue(colKMP_ZAV_POSTO, tmpZASTITNI)
@@ -502,12 +511,12 @@ Public Class KalkMPSvi
         Dim myPageFooter As String = My.Application.Info.Copyright
 
         Dim myPageFooterPageNumber As String = "[Page # of Pages #]"
-        Dim myPageFooterUser As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim myPageFooterUser As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
 
         If GetFirma.DatumNaDokumentima Then
-            myPageFooterUser = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            myPageFooterUser = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            myPageFooterUser = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            myPageFooterUser = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         ' The three header and footer strings fill the left, centre and right parts of the page.
