@@ -240,12 +240,10 @@ Public Class KalkulacijaRasporedPRI
                 servisRMS.Close()
                 success = True
 
-                ' Only messages starting with ERROR are shown, but any non-empty errMsg still
-                ' skips the reshaping below.
-                If Not String.IsNullOrEmpty(errMsg) Then
-                    If errMsg.StartsWith("ERROR") Then
-                        WarningMessage(errMsg)
-                    End If
+                ' Only messages starting with ERROR are shown, and only they skip the reshaping
+                ' below.
+                If Not String.IsNullOrEmpty(errMsg) AndAlso errMsg.StartsWith("ERROR") Then
+                    WarningMessage(errMsg)
                 Else
                     If Not dtStanja.Columns.Contains("PRENOS") Then
                         dtStanja.Columns.Add("PRENOS", GetType(Decimal))
@@ -408,6 +406,7 @@ Public Class KalkulacijaRasporedPRI
     ''' document number. An empty list is still sent.
     ''' </summary>
     Private Sub btnSnimi_Click(sender As Object, e As EventArgs) Handles btnSnimi.Click
+        If dtStanja Is Nothing OrElse Not dtStanja.Columns.Contains("PRENOS") Then Exit Sub
         Dim i As Integer = dtStanja.Rows.Count
         Dim dtZaPrenosnice As DataTable = New DataTable("ZaPrenosnice")
         Dim dwPren As DataView = New DataView(dtStanja)
