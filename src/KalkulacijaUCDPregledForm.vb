@@ -54,7 +54,7 @@ Public Class KalkulacijaUCDPregledForm
             ' isLoading keeps the options handler from acting while the form loads. It is reset
             ' for both branches below.
             isLoading = True
-            Call PopulateGrid(0)
+            Call PopulateGrid(trenutniPrikaz)
         Else
             Me.Text = "Razdužni list - dodatni"
             btnAnalitika.Text = "Učitaj izgled"
@@ -117,7 +117,7 @@ Public Class KalkulacijaUCDPregledForm
     Private Sub btnAnalitika_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAnalitika.Click
         ' In discharge-list mode this button only reloads the saved layout and does not fetch data
         ' again.
-        If trenutniPrikaz = 2 Then
+        If trenutniPrikaz >= 2 Then
             Call LoadUserSettings()
             Exit Sub
         End If
@@ -146,12 +146,11 @@ Public Class KalkulacijaUCDPregledForm
             ' The DevExpress printing system fills in the page number and the page count from this
             ' pattern.
             Dim FooterLine2 As String = "[Page # of Pages #]"
-            ' Prezime must not be empty, because Substring(0, 1) throws otherwise.
-            Dim FooterLine3 As String = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". "
+            Dim FooterLine3 As String = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". "
             If GetFirma.DatumNaDokumentima Then
-                FooterLine3 = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". " + Now()
+                FooterLine3 = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". " + Now()
             Else
-                FooterLine3 = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". "
+                FooterLine3 = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". "
             End If
 
             Dim pageit As DevExpress.XtraPrinting.PageHeaderFooter = TryCast(PrintableComponentLink1.PageHeaderFooter, DevExpress.XtraPrinting.PageHeaderFooter)
@@ -169,11 +168,11 @@ Public Class KalkulacijaUCDPregledForm
             Dim HeaderLine3 As String = myBrojTransporta + "  (" + myDatumUvoza + ")" + "   UCD:" + myUCD
             Dim FooterLine1 As String = My.Application.Info.Copyright
             Dim FooterLine2 As String = "[Page # of Pages #]"
-            Dim FooterLine3 As String = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". "
+            Dim FooterLine3 As String = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". "
             If GetFirma.DatumNaDokumentima Then
-                FooterLine3 = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". " + Now()
+                FooterLine3 = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". " + Now()
             Else
-                FooterLine3 = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". "
+                FooterLine3 = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". "
             End If
 
             Dim pageit As DevExpress.XtraPrinting.PageHeaderFooter = TryCast(PrintableComponentLink1.PageHeaderFooter, DevExpress.XtraPrinting.PageHeaderFooter)
