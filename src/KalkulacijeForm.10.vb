@@ -149,7 +149,7 @@ Partial Public Class KalkulacijeForm
             If txtDodatniTekstA.Text = "" Then
                 ShowYesNo("Ovom artiklu se prate rokovi a niste upisali LOT u polje Dodani teskt!", LR(1503), "lorneTra EDI", False)
                 If gYesNo = 0 Then
-                    txtSifraA.Focus()
+                    txtDodatniTekstA.Focus()
                     Return False
                 End If
             End If
