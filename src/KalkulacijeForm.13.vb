@@ -85,6 +85,7 @@ Partial Public Class KalkulacijeForm
             End If
 
             pmForm.Close()
+            pmForm.Dispose()
 
         End If
 
@@ -96,9 +97,9 @@ Partial Public Class KalkulacijeForm
             If cPartner.DogovoreniDPO <> 0 Then
                 tmpDatumDPO = DateAdd(DateInterval.Day, cPartner.DogovoreniDPO, CDate(deDatumFaktura.EditValue))
                 txtDpoDani.Text = cPartner.DogovoreniDPO
+                deDPO.EditValue = FMDT(tmpDatumDPO, DateFormat.ShortDate)
             End If
 
-            deDPO.EditValue = FMDT(tmpDatumDPO, DateFormat.ShortDate)
             PopulateLookupTenderi(CDate(deDatum.EditValue), txtDobavljac.Text)
 
             ' A domestic partner, one in the firm's country, gets the domestic supplier account;
@@ -382,8 +383,8 @@ Partial Public Class KalkulacijeForm
                     txtPopustRacunicaA.Tag = FMDec(dtTenderi.Rows(nUTenderuRedniBroj).Item("UGS_POPUSTPOS_IZNOS"), 2)
                     txtPopustRacunicaA.Properties.AccessibleDescription = ""
                 ElseIf dtTenderi.Rows(nUTenderuRedniBroj).Item("UGS_TIPPOPUSTA") = 1 Then
-                    cePopustPosA.EditValue = FMDec((FMDec(dtTenderi.Rows(nUTenderuRedniBroj).Item("UGS_POPUSTPOS_IZNOS"), gZ) / FMDec(dtTenderi.Rows(nUTenderuRedniBroj).Item("UGS_UGOVORENAMPC"), gZ)) * 100, 2)
-                    cePopustPosA.Tag = ((FMDec(dtTenderi.Rows(nUTenderuRedniBroj).Item("UGS_POPUSTPOS_IZNOS"), gZ) / FMDec(dtTenderi.Rows(nUTenderuRedniBroj).Item("UGS_UGOVORENAMPC"), gZ)) * 100)
+                    cePopustPosA.EditValue = FMDec((FMDec(dtTenderi.Rows(nUTenderuRedniBroj).Item("UGS_POPUSTPOS_IZNOS"), gZ) / FMDec(dtTenderi.Rows(nUTenderuRedniBroj).Item("UGS_UGOVORENAVPC"), gZ)) * 100, 2)
+                    cePopustPosA.Tag = ((FMDec(dtTenderi.Rows(nUTenderuRedniBroj).Item("UGS_POPUSTPOS_IZNOS"), gZ) / FMDec(dtTenderi.Rows(nUTenderuRedniBroj).Item("UGS_UGOVORENAVPC"), gZ)) * 100)
                     cePopustA.EditValue = FMDec(dtTenderi.Rows(nUTenderuRedniBroj).Item("UGS_POPUSTPOS_IZNOS"), gZ)
                     txtPopustRacunicaA.Text = CStr(FMDec(dtTenderi.Rows(nUTenderuRedniBroj).Item("UGS_POPUSTPOS_IZNOS"), 2))
                     txtPopustRacunicaA.Tag = FMDec(dtTenderi.Rows(nUTenderuRedniBroj).Item("UGS_POPUSTPOS_IZNOS"), 2)
