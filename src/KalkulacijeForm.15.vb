@@ -194,7 +194,8 @@ Partial Public Class KalkulacijeForm
     End Sub
     Private Sub LoadZavisnihTroskovaCallBack(ByVal Rezult As IAsyncResult)
         Dim MyData As ZavisniDeleg = CType(Rezult.AsyncState, ZavisniDeleg)
-        zavTrDT = MyData.EndInvoke(Rezult)
+        Dim novaTabela As DataTable = MyData.EndInvoke(Rezult)
+        If Me.IsHandleCreated Then Me.BeginInvoke(New Action(Sub() zavTrDT = novaTabela)) Else zavTrDT = novaTabela
 
     End Sub
 
@@ -346,6 +347,8 @@ Partial Public Class KalkulacijeForm
                 ceZavisniPosA.EditValue = FMDec((ceZavisniA.EditValue / ceNetoFCKMA.EditValue) * 100, 4)
             End If
         End If
+
+        If mogucaCarinskaTarifa IsNot Nothing Then mogucaCarinskaTarifa.Dispose()
 
 
     End Sub
