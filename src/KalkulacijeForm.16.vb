@@ -78,7 +78,7 @@ Partial Public Class KalkulacijeForm
             End If
             ' The thread finishes through PrikaziInfoZadnjaNabavaArtiklaCallBack2, which hides the
             ' progress bar again.
-            artikalInfoThread = New Threading.Thread(Sub() clRMSta.PrikaziInfoZadnjaNabavaArtiklaBezReportera(comboInfoArtikla.SelectedIndex, zaSifru, cSifrant, cPrimalac))
+            artikalInfoThread = New Threading.Thread(Sub() clRMSta.PrikaziInfoZadnjaNabavaArtiklaBezReportera(iTip, zaSifru, cSifrant, cPrimalac))
             artikalInfoThread.IsBackground = True
             artikalInfoThread.Name = "ZadnjaNabava"
             artikalInfoThread.Start()
@@ -308,7 +308,7 @@ Partial Public Class KalkulacijeForm
 
     Private Sub PopulateInicijalnoSviCombo()
         PopulateLookUpValuta()
-        PopulateComboInfoArtikla()
+        comboInfoArtikla.BeginInvoke(New MethodInvoker(AddressOf PopulateComboInfoArtikla))
     End Sub
 
     Private Sub HandleCallBackComboi(ByVal rezult As IAsyncResult)
