@@ -289,7 +289,7 @@ Partial Class KalkulacijeForm
         cePopustPosA.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
         cePopustPosA.Properties.DisplayFormat.FormatString = "n2"
         cePopustPosA.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
-        cePopustPosA.Properties.EditFormat.FormatString = "n2,"
+        cePopustPosA.Properties.EditFormat.FormatString = "n2"
         cePopustPosA.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         cePopustPosA.Properties.MaskSettings.Set("mask", "n2")
         cePopustPosA.Properties.Precision = 2
