@@ -485,7 +485,7 @@ Partial Public Class KalkulacijeForm
                     Dim StartArticle As Integer
                     Dim isSplited As Boolean = False
 
-                    ' Each time the 51st, 101st, 151st or 201st distinct key first appears, rows
+                    ' Each time the 51st, 101st, 151st, 201st and so on distinct key first appears, rows
                     ' myStart to i-1 (the previous 50 keys) are written as one file, and the next
                     ' batch starts at row i. Example: 120 keys give _1 with keys 1–50 and _2 with
                     ' keys 51–100, and the tail block below writes _3 with keys 101–120.
@@ -498,7 +498,7 @@ Partial Public Class KalkulacijeForm
                         End If
 
                         '50 naimenovanja
-                        If (myBrojac = 51 Or myBrojac = 101 Or myBrojac = 151 Or myBrojac = 201) Then
+                        If (myBrojac > 1 AndAlso myBrojac Mod 50 = 1) Then
                             ' isSplited stops later rows of the same key from writing the batch
                             ' again; it resets only when the key changes.
                             If isSplited = False Then
@@ -673,7 +673,10 @@ Partial Public Class KalkulacijeForm
 
         Catch ex As Exception
             GlobalServiceMessage(NameOf(RMUpitnaImportExcel) & "-Snimi", ex.ToString)
+            SetHourGlass(False)
             Exit Sub
+        Finally
+            If clServiceLW.State = CommunicationState.Faulted Then clServiceLW.Abort() Else clServiceLW.Close()
         End Try
 
         ' The header is reread before the lines, the same as in the transport file import.
