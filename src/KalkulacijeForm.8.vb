@@ -87,8 +87,8 @@ Partial Public Class KalkulacijeForm
             ' only after Delete returns without throwing.
             classRMZag.Delete(brojDokumentaBrisan, nrProvjereOstvarenostiIspravke, vrstaDokumenta)
 
-            For Each rowHandleZaglavlja In Me.GVZag.GetSelectedRows()
-                dtZag.Rows.Remove(GVZag.GetDataRow(rowHandleZaglavlja))
+            For Each redZaglavlja As DataRow In Array.ConvertAll(Of Integer, DataRow)(Me.GVZag.GetSelectedRows(), Function(h) GVZag.GetDataRow(h))
+                dtZag.Rows.Remove(redZaglavlja)
             Next
             Me.GCZag.RefreshDataSource()
 
@@ -167,8 +167,8 @@ Partial Public Class KalkulacijeForm
             myFasRowIndex = Me.GVSta.FocusedRowHandle
             classRMSta.Delete(brojStavkeBrisane, 2)
 
-            For Each rowHandleStavka In GVSta.GetSelectedRows()
-                dtSta.Rows.Remove(GVSta.GetDataRow(rowHandleStavka))
+            For Each redStavke As DataRow In Array.ConvertAll(Of Integer, DataRow)(GVSta.GetSelectedRows(), Function(h) GVSta.GetDataRow(h))
+                dtSta.Rows.Remove(redStavke)
             Next
             Me.GCSta.RefreshDataSource()
 
@@ -262,8 +262,12 @@ Partial Public Class KalkulacijeForm
 
         ' DPO days are counted from the invoice date to the DPO date. Example: 1 March to 31 March
         ' gives 30. A DPO before the invoice date gives a negative count.
-        pom = DateAndTime.DateDiff(DateInterval.Day, CDate(Me.deDatumFaktura.EditValue), CDate(Me.deDPO.EditValue))
-        Me.txtDpoDani.Text = pom
+        If Me.deDatumFaktura.EditValue IsNot Nothing AndAlso Me.deDPO.EditValue IsNot Nothing Then
+            pom = DateAndTime.DateDiff(DateInterval.Day, CDate(Me.deDatumFaktura.EditValue), CDate(Me.deDPO.EditValue))
+            Me.txtDpoDani.Text = pom
+        Else
+            Me.txtDpoDani.Text = ""
+        End If
 
         ' If the KUF text cannot be resolved, a fixed message is shown instead.
         Try
