@@ -53,9 +53,13 @@ Public Class KarticaReport
                 Catch ex As Exception
                     GlobalServiceMessage("KarticaReport-Konta", ex.ToString)
                 Finally
-                    ' The channel is closed on both success and failure. Cloud cannot be used
+                    ' The channel is closed on success, or aborted when faulted. Cloud cannot be used
                     ' again after this.
-                    Cloud.Close()
+                    If Cloud.State = System.ServiceModel.CommunicationState.Faulted Then
+                        Cloud.Abort()
+                    Else
+                        Cloud.Close()
+                    End If
                 End Try
 
                 If IsDrugiJezik Then
@@ -115,7 +119,7 @@ Public Class KarticaReport
                 Catch ex As Exception
                     GlobalServiceMessage("KarticaReport-Kupci", ex.ToString)
                 Finally
-                    Cloud.Close()
+                    If Cloud.State = System.ServiceModel.CommunicationState.Faulted Then Cloud.Abort() Else Cloud.Close()
                 End Try
 
                 Me.txtTitle.Text = LR(64) & " - " & LR(152) 'POMOĆNA KNJIGA  - KUPCI
@@ -156,7 +160,7 @@ Public Class KarticaReport
                 Catch ex As Exception
                     GlobalServiceMessage("KarticaReport-Dobavljaci", ex.ToString)
                 Finally
-                    Cloud.Close()
+                    If Cloud.State = System.ServiceModel.CommunicationState.Faulted Then Cloud.Abort() Else Cloud.Close()
                 End Try
 
                 Me.txtTitle.Text = LR(64) & " - " & LR(153) 'POMOĆNA KNJIGA  - DOBAVLJAČI
@@ -197,7 +201,7 @@ Public Class KarticaReport
                 Catch ex As Exception
                     GlobalServiceMessage("KarticaReport-Ostali", ex.ToString)
                 Finally
-                    Cloud.Close()
+                    If Cloud.State = System.ServiceModel.CommunicationState.Faulted Then Cloud.Abort() Else Cloud.Close()
                 End Try
 
                 Me.txtTitle.Text = LR(64) & " - " & LR(154) 'POMOĆNA KNJIGA  - OSTALI
@@ -238,7 +242,7 @@ Public Class KarticaReport
                 Catch ex As Exception
                     GlobalServiceMessage("KarticaReport-StalnoSredstvo", ex.ToString)
                 Finally
-                    Cloud.Close()
+                    If Cloud.State = System.ServiceModel.CommunicationState.Faulted Then Cloud.Abort() Else Cloud.Close()
                 End Try
 
                 Me.txtTitle.Text = LR(904).ToUpper 'STALNA SREDSTVA
@@ -281,7 +285,7 @@ Public Class KarticaReport
                 Catch ex As Exception
                     GlobalServiceMessage("KarticaReport-Usluga", ex.ToString)
                 Finally
-                    Cloud.Close()
+                    If Cloud.State = System.ServiceModel.CommunicationState.Faulted Then Cloud.Abort() Else Cloud.Close()
                 End Try
 
                 Me.txtTitle.Text = LR(1300).ToUpper 'KARTICA USLUGE
@@ -367,11 +371,10 @@ Public Class KarticaReport
 
         Me.txtCopyRight.Text = My.Application.Info.Copyright
         If GetFirma.DatumNaDokumentima Then
-            ' Prezime needs at least one character, because Substring(0, 1) throws on an empty
-            ' surname. Now is appended in the default date-time format.
-            Me.txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            ' Now is appended in the default date-time format.
+            Me.txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            Me.txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            Me.txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
 
