@@ -15,6 +15,7 @@ Public Class KarticaReportGrupe
         ' Add any initialization after the InitializeComponent() call.
 
         Call SetHourGlass(True)
+        Try
         Dim ds As New DataSet
         Dim dsLagano As String = String.Empty
         ' Credentials come from the global auto-login values and the endpoint address is resolved
@@ -206,6 +207,7 @@ Public Class KarticaReportGrupe
                     End If
 
                 Catch ex As Exception
+                    WSKnjizenje.Abort()
                     GlobalServiceMessage("KarticaReportGrupe-SaldoKonti Kupaca", ex.ToString)
                     Exit Sub
                 End Try
@@ -280,6 +282,7 @@ Public Class KarticaReportGrupe
                     End If
 
                 Catch ex As Exception
+                    WSKnjizenje.Abort()
                     GlobalServiceMessage("KarticaReportGrupe-SaldoKonti Dobavljaca", ex.ToString)
                     Exit Sub
                 End Try
@@ -374,6 +377,7 @@ Public Class KarticaReportGrupe
                     End If
 
                 Catch ex As Exception
+                    WSKnjizenje.Abort()
                     GlobalServiceMessage("KarticaReportGrupe-SaldoKonti Ostali", ex.ToString)
                 Finally
                     WSKnjizenje.Close()
@@ -442,6 +446,7 @@ Public Class KarticaReportGrupe
                     End If
 
                 Catch ex As Exception
+                    WSKnjizenje.Abort()
                     GlobalServiceMessage("KarticaReportGrupe-KarticeKonta", ex.ToString)
                 Finally
                     WSKnjizenje.Close()
@@ -486,7 +491,7 @@ Public Class KarticaReportGrupe
                 ' In second-language mode GRUPA is rebuilt from SIFRA and the account's second
                 ' name. This overwrites the service's grouping text, so groups then follow SIFRA.
                 ' There is one account lookup per row.
-                If DrugiJezik Then
+                If DrugiJezik AndAlso Not ds Is Nothing AndAlso ds.Tables.Count > 0 Then
                     Dim oKonta As classKonta
                     For i As Integer = 0 To ds.Tables(0).Rows.Count - 1 Step 1
                         oKonta = New classKonta(ds.Tables(0).Rows(i).Item("SIFRA"))
@@ -533,6 +538,7 @@ Public Class KarticaReportGrupe
                     End If
 
                 Catch ex As Exception
+                    WSKnjizenje.Abort()
                     GlobalServiceMessage("KarticaReportGrupe-KarticeStalna", ex.ToString)
                 Finally
                     WSKnjizenje.Close()
@@ -603,6 +609,7 @@ Public Class KarticaReportGrupe
                     End If
 
                 Catch ex As Exception
+                    WSKnjizenje.Abort()
                     GlobalServiceMessage("KarticaReportGrupe-KupDob", ex.ToString)
                     Exit Sub
                 End Try
@@ -708,7 +715,9 @@ Public Class KarticaReportGrupe
 
         End If
 
+        Finally
         Call SetHourGlass(False)
+        End Try
     End Sub
     Private Sub FixedResursi()
         txtMojaFirma.Text = GetFirma.FirmaIme
@@ -716,9 +725,9 @@ Public Class KarticaReportGrupe
         ' When the company prints dates on documents, the current date and time follow the user's
         ' name.
         If GetFirma.DatumNaDokumentima Then
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
     End Sub
 End Class
