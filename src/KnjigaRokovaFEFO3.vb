@@ -79,6 +79,7 @@ Public Class KnjigaRokovaFEFO3
                 Exit Sub
             End If
         Catch ex As Exception
+            myClientService3.Abort()
             GlobalServiceMessage("KnjigaRokovaFEFO3", ex.ToString)
             Exit Sub
         End Try
@@ -376,11 +377,11 @@ Public Class KnjigaRokovaFEFO3
         Dim myString4 As String = My.Application.Info.Copyright
         ' The printing system replaces this placeholder with page numbers.
         Dim myString5 As String = "[Page # of Pages #]"
-        Dim myString6 As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim myString6 As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         If GetFirma.DatumNaDokumentima Then
-            myString6 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            myString6 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            myString6 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            myString6 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         Dim phf As PageHeaderFooter = TryCast(PrintableComponentLink1.PageHeaderFooter, PageHeaderFooter)
