@@ -137,11 +137,13 @@ Partial Public Class KontaBudzetForm
                     WarningMessage(serErr)
                 End If
             Catch ex As System.Net.WebException
+                clsCB.Abort()
                 SetHourGlass(False)
                 GlobalServiceMessage("CloudBudzet-PopulateGrid", ex.ToString)
                 ' On failure the grid keeps the previous year's data.
                 Exit Sub
             Catch ex As Exception
+                clsCB.Abort()
                 SetHourGlass(False)
                 WarningMessage(serErr + " " + ex.ToString)
                 Exit Sub
