@@ -21,6 +21,9 @@ Public Class LinqForm
     Public Shared Function GetDataTableFromArray(ByVal array As Object()) As DataTable
 
         Dim dt As New DataTable()
+        For i As Integer = 0 To array.Length - 1
+            dt.Columns.Add("Column" & (i + 1).ToString(), GetType(Object))
+        Next
         dt.LoadDataRow(array, True)
         Return dt
 
