@@ -599,6 +599,7 @@ Public Class ListReport5Grupa
                 Catch ex As Exception
                     ' FixedResursi is skipped on this path, so the footer keeps its designer
                     ' texts.
+                    CloudGK.Abort()
                     txtTitle.Text = ex.Message
                     Exit Sub
                 End Try
@@ -695,6 +696,7 @@ Public Class ListReport5Grupa
                         Exit Sub
                     End If
                 Catch ex As Exception
+                    CloudHotel.Abort()
                     txtTitle.Text = ex.Message
                     Exit Sub
                 End Try
@@ -825,11 +827,10 @@ Public Class ListReport5Grupa
         txtMojaFirma.Text = GetFirma().FirmaIme
         txtCopyRight.Text = My.Application.Info.Copyright
         If GetFirma().DatumNaDokumentima Then
-            ' Prezime must be non-empty, or Substring(0, 1) throws. With DatumNaDokumentima on,
-            ' the print time is appended to the name.
-            txtUser.Text = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". " + CStr(Now)
+            ' With DatumNaDokumentima on, the print time is appended to the name.
+            txtUser.Text = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". " + CStr(Now)
         Else
-            txtUser.Text = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". "
+            txtUser.Text = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". "
         End If
 
     End Sub
