@@ -310,13 +310,16 @@ Public Class LyonessManagementForm
 
         If GetFirma.LyonessID = "" Then Exit Sub
 
-        ' LYN_SYNC and STORNO must be non-null here, because CShort of DBNull throws.
-        Dim sendovano As Int16 = CShort(gView.GetFocusedRowCellValue(Me.colLYN_SYNC))
+        ' STORNO must be non-null here, because CShort of DBNull throws; an empty LYN_SYNC counts as 0.
+        Dim sendovano As Int16 = NullToInt16(gView.GetFocusedRowCellValue(Me.colLYN_SYNC))
         Dim tip As Int16 = CShort(gView.GetFocusedRowCellValue(Me.colSTORNO))
 
         ' Only unsent rows are resent; the context menu is also disabled for sent rows.
         If sendovano = 0 Then
             Dim id As Integer = CInt(gView.GetFocusedRowCellValue(Me.colRMZ_ID))
+            Dim kasa As Int16 = CShort(gView.GetFocusedRowCellValue(Me.colRMZ_POS_KASA))
+            Dim skladiste As Int16 = CShort(gView.GetFocusedRowCellValue(Me.colRMZ_SKLADISTE))
+            Dim bf As Object = gView.GetFocusedRowCellValue(Me.colRMZ_BF)
 
             Call PrikaziProgresFormu("Slanje računa u toku...molimo pričekajte")
 
@@ -329,9 +332,8 @@ Public Class LyonessManagementForm
             ' STORNO 0 sends a normal receipt; any other value sends a cancellation, which also
             ' needs RMZ_BF.
             If tip = 0 Then
-                ' The lambda reads the focused row's cells when the thread runs, not when the menu
-                ' is clicked.
-                lyonessLiveThread = New System.Threading.Thread(Sub() lyo.ProcesirajRacun(CInt(gView.GetFocusedRowCellValue(Me.colRMZ_ID)), CShort(gView.GetFocusedRowCellValue(Me.colRMZ_POS_KASA)), CShort(gView.GetFocusedRowCellValue(Me.colRMZ_SKLADISTE))))
+                ' The lambda uses the focused row's cells as read when the menu is clicked.
+                lyonessLiveThread = New System.Threading.Thread(Sub() lyo.ProcesirajRacun(id, kasa, skladiste))
                 ' A background thread does not keep the application alive after the form closes.
                 lyonessLiveThread.IsBackground = True
                 lyonessLiveThread.Name = "ProcesiranjeRacuna"
@@ -340,7 +342,7 @@ Public Class LyonessManagementForm
                 lyonessLiveThread.TrySetApartmentState(Threading.ApartmentState.STA)
                 lyonessLiveThread.Start()
             Else
-                lyonessLiveThread = New System.Threading.Thread(Sub() lyo.ProcesirajStornoRacun(CInt(gView.GetFocusedRowCellValue(Me.colRMZ_ID)), CShort(gView.GetFocusedRowCellValue(Me.colRMZ_POS_KASA)), CShort(gView.GetFocusedRowCellValue(Me.colRMZ_SKLADISTE)), CStr(gView.GetFocusedRowCellValue(Me.colRMZ_BF))))
+                lyonessLiveThread = New System.Threading.Thread(Sub() lyo.ProcesirajStornoRacun(id, kasa, skladiste, CStr(bf)))
                 lyonessLiveThread.IsBackground = True
                 lyonessLiveThread.Name = "ProcesiranjeStornoRacuna"
                 lyonessLiveThread.TrySetApartmentState(Threading.ApartmentState.STA)
@@ -363,10 +365,16 @@ Public Class LyonessManagementForm
         If Not fPom2Form Is Nothing Then fPom2Form.Close()
 
         If sMsg = "OK" Then
-            Dim row_ind As Integer = gView.FocusedRowHandle
+            Dim row_ind As Integer = -1
+            For i As Integer = 0 To gView.DataRowCount - 1
+                Dim v As Object = gView.GetRowCellValue(i, Me.colRMZ_ID)
+                If v IsNot Nothing AndAlso Not IsDBNull(v) AndAlso CInt(v) = zagID Then
+                    row_ind = i
+                    Exit For
+                End If
+            Next
             If row_ind < 0 Then Exit Sub
-            ' The row removed is whichever row is focused when the reply arrives; zagID is not
-            ' used to find it.
+            ' The row removed is the one whose RMZ_ID matches zagID.
             gView.DeleteRow(row_ind)
         Else
             WarningMessage(sMsg)
