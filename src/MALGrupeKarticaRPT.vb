@@ -17,6 +17,7 @@ Public Class MALGrupeKarticaRPT
             rs = client.DajGrupuKarticaReport(gFirmaGUID, grupaID)
             client.Close()
         Catch ex As Exception
+            client.Abort()
             MsgBox(ex.Message)
         End Try
 
@@ -45,9 +46,9 @@ Public Class MALGrupeKarticaRPT
         txtMojaFirma.Text = GetFirma.FirmaIme
         txtCopyRight.Text = My.Application.Info.Copyright
         If GetFirma.DatumNaDokumentima = True Then
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
     End Sub
 
