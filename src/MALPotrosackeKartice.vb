@@ -194,7 +194,8 @@ Public Class MALPotrosackeKartice
                 dt.AcceptChanges()
             End If
         Catch ex As Exception
-
+            sc.Abort()
+            WarningMessage(ex.Message)
         End Try
         ' Runs even when the call fails: dt is then still Nothing and the grid is left with no
         ' rows.
