@@ -98,6 +98,7 @@ Public Class MALUpisBodova
             ' webMessage is filled by the service. An empty or blank message means the save
             ' succeeded.
             ws.SnimiBodove(gFirmaGUID, bodoviDT, True, webMessage)
+            ws.Close()
             If Not String.IsNullOrWhiteSpace(webMessage) Then
                 'poruka u slučaju greške
                 WarningMessage(webMessage)
@@ -115,7 +116,9 @@ Public Class MALUpisBodova
                 txtNapomena.Text = ""
             End If
         Catch ex As Exception
+            ws.Abort()
             GlobalServiceMessage("classPOSKasa_" & System.Reflection.MethodBase.GetCurrentMethod().Name, ex.ToString)
+            WarningMessage("Upis bodova nije uspio!")
         End Try
     End Sub
 
@@ -132,13 +135,16 @@ Public Class MALUpisBodova
     End Sub
 
     Private Sub txtNaKarticu_Validated(sender As Object, e As EventArgs) Handles txtNaKarticu.Validated
+        myNaKarticu = New KontaktStruktura
+        lblNaIme.Text = ""
+        lblStanjeBodova.Text = "Stanje bodova: 0"
         'provjera je li je upisana kartica
         If txtNaKarticu.Text.Length > 5 Then
             If Not classKontakti.cacheKontakti Is Nothing Then
                 'provjera je li je kartica važeća
                 Dim tmpRows() As DataRow = classKontakti.cacheKontakti.Select("BrojKartice='" & txtNaKarticu.Text.Replace("'", "''") & "'")
-                ' If several rows match, the last one wins. With no match, the previous card data
-                ' stays in myNaKarticu.
+                ' If several rows match, the last one wins. With no match, myNaKarticu stays
+                ' empty.
                 For Each tmpRow As DataRow In tmpRows
                     myNaKarticu.brojKartice = tmpRow("BrojKartice")
                     myNaKarticu.grupaKartice = tmpRow("GrupaKartice")
@@ -152,8 +158,7 @@ Public Class MALUpisBodova
                     ProgresStanja.Visible = True
                     Dim delStanje As New ExecuteStanjeDelegat(AddressOf StanjeBodovaKartice)
                     ' The balance call is fire-and-forget. The result comes back through
-                    ' UpdateUISafeThread, and a failure is only logged, leaving the indicator
-                    ' visible.
+                    ' UpdateUISafeThread, and a failure is logged and hides the indicator.
                     delStanje.BeginInvoke(Nothing, Nothing)
                 End If
             End If
@@ -173,7 +178,9 @@ Public Class MALUpisBodova
             ws.Close()
             UpdateUISafeThread(stanjeBod)
         Catch ex As Exception
+            ws.Abort()
             GlobalServiceMessage(String.Format("{0}-{1}", Me.GetType().Name, System.Reflection.MethodBase.GetCurrentMethod().Name), ex.ToString)
+            Me.Invoke(New System.Windows.Forms.MethodInvoker(Sub() ProgresStanja.Visible = False))
         End Try
     End Sub
     Private Sub UpdateUISafeThread(broj As Decimal)
