@@ -173,6 +173,7 @@ Partial Public Class MainForm
                 Exit Sub
             End If
         Catch ex As Exception
+            GKP.Abort()
             MsgBox("Local:" & ex.ToString)
             Exit Sub
         End Try
