@@ -148,9 +148,9 @@ Partial Public Class MainForm
                 DefinicijaPravaUOffLineNacinu()
                 Try
                     For Each ChildForm As DevExpress.XtraEditors.XtraForm In Me.MdiChildren
-                        ' Only POSForm stays open here. The automatic offline path at 70 also
-                        ' keeps TouchPOSForm.
-                        If ChildForm.Name <> "POSForm" Then
+                        ' POSForm and TouchPOSForm stay open here, as on the automatic offline
+                        ' path at 70.
+                        If ChildForm.Name <> "POSForm" AndAlso ChildForm.Name <> "TouchPOSForm" Then
                             ChildForm.Close()
                         End If
                     Next
@@ -288,6 +288,8 @@ Partial Public Class MainForm
                 BL_serviceGK.RazmjenaGK(gFirmaGUID, MojDataSet, PovratnePoruke)
                 BL_serviceGK.Close()
             Catch ex As Exception
+                BL_serviceGK.Abort()
+                BezProblema = False
                 MsgBox(ex.ToString)
             Finally
                 MojDataSet.Dispose()
@@ -297,7 +299,7 @@ Partial Public Class MainForm
             ' the service keeps the cached entries so they are sent again on the next exchange.
             If PovratnePoruke <> String.Empty Then
                 MsgBox(PovratnePoruke)
-            Else
+            ElseIf BezProblema Then
                 Cache_Delete("tblGKMaster", True)
             End If
             If Not (KokaIde Is Nothing) Then KokaIde.Dispose()
@@ -338,6 +340,8 @@ Partial Public Class MainForm
                 BL_serviceGK.RazmjenaSS(gFirmaGUID, MojDataSet, PovratnePoruke)
                 BL_serviceGK.Close()
             Catch ex As Exception
+                BL_serviceGK.Abort()
+                BezProblema = False
                 MsgBox(ex.ToString)
             Finally
                 MojDataSet.Dispose()
@@ -345,7 +349,7 @@ Partial Public Class MainForm
 
             If PovratnePoruke <> String.Empty Then
                 MsgBox(PovratnePoruke)
-            Else
+            ElseIf BezProblema Then
                 Cache_Delete("tblSSMaster", True)
             End If
         End If
@@ -403,6 +407,7 @@ Partial Public Class MainForm
                     End If
                 End If
             Catch ex As Exception
+                BL_serviceGK.Abort()
                 MsgBox(ex.ToString)
             Finally
                 MojDataSet.Dispose()
@@ -442,11 +447,6 @@ Partial Public Class MainForm
 
         ' The counter only grows on the UI thread. After 11 updates the 12th call resets it to 0
         ' and counting starts again at 1.
-        If curProgress > 10 Then
-            curProgress = 0
-            PrikazOsvjezavanjaBar.Caption = String.Empty
-        End If
-
         If RibbonStatusBar1.InvokeRequired = True Then
             args = New Object() {mojeIme}
 
@@ -455,6 +455,10 @@ Partial Public Class MainForm
             ' _RefreshPosDelegat then also runs on the UI thread.
             Me.RibbonStatusBar1.Invoke(Damelege, args)
         Else
+            If curProgress > 10 Then
+                curProgress = 0
+                PrikazOsvjezavanjaBar.Caption = String.Empty
+            End If
             curProgress += 1
             PrikazOsvjezavanjaBar.Caption = "Osvježavanje " & mojeIme
             ' The POS price list is refreshed only for the "Cjenovnici" step, and only when a
