@@ -311,7 +311,7 @@ Partial Public Class MainForm
                 key2.SetValue("Tema", gSkinIme)
             Catch ex As Exception
             Finally
-                key2.Close()
+                If key2 IsNot Nothing Then key2.Close()
             End Try
         End If
     End Sub
@@ -579,10 +579,15 @@ Partial Public Class MainForm
                     Dim d As OsvjeziDelegate = AddressOf OsvjeziSlike
                     ' BeginInvoke starts OsvjeziSlike without waiting for it, so a slow download
                     ' does not hold up the company switch.
-                    d.BeginInvoke(Nothing, Nothing)
+                    d.BeginInvoke(Sub(ar)
+                                      Try
+                                          d.EndInvoke(ar)
+                                      Catch ex2 As Exception
+                                      End Try
+                                  End Sub, Nothing)
                 Else
-                    ' Image.FromFile keeps the file open for as long as the image is in use.
-                    Me.BackgroundImage = Image.FromFile(dokumentiPath & gFirmaGUID & ".png")
+                    ' The image is read from a copy in memory, so the file is not kept open.
+                    Me.BackgroundImage = Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(dokumentiPath & gFirmaGUID & ".png")))
                 End If
             Else
                 ' Offline, nothing is downloaded and the built-in image is used.
@@ -609,6 +614,8 @@ Partial Public Class MainForm
                         Me.BackgroundImage = Image.FromFile(My.Application.Info.DirectoryPath & "\bg.png")
                     Catch exc As System.IO.FileNotFoundException
                     End Try
+                Else
+                    Me.BackgroundImage = Image.FromStream(New System.IO.MemoryStream(slika))
                 End If
             Else
                 Me.BackgroundImage = My.Resources.LineWin2561
@@ -649,7 +656,8 @@ Partial Public Class MainForm
                 fs.Write(slika, 0, slika.Length)
                 fs.Flush()
                 fs.Close()
-                Me.BackgroundImage = Image.FromFile(dokumentiPath & gFirmaGUID & ".png")
+                Dim img As Image = Image.FromFile(dokumentiPath & gFirmaGUID & ".png")
+                Me.BeginInvoke(New MethodInvoker(Sub() Me.BackgroundImage = img))
             End If
 
             slika = Nothing
