@@ -137,12 +137,13 @@ Public Class MyCollection
     End Property
 
     ''' <summary>
-    ''' Init rebuilds rows empty rows first, and values are then copied by index. The source must
-    ''' not hold more than rows items, or Item(i) goes past the end.
+    ''' Init rebuilds rows empty rows first, and values are then copied by index. If the source
+    ''' holds more than rows items, empty rows are added to match.
     ''' </summary>
     Public Sub Assign(ByVal fCollection As MyCollection)
         Init()
         For i = 0 To fCollection.Count - 1
+            If i >= Count Then Add(New Row(Nothing))
             Item(i).SetValue(fCollection(i).Val)
         Next
     End Sub
@@ -160,6 +161,7 @@ Public Class MyCollection
     ''' </summary>
     Public Sub Init()
         Clear()
+        Invalidate()
         For i = 0 To rows - 1
             Add(New Row(Nothing))
         Next
