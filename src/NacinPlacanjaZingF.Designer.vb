@@ -243,8 +243,8 @@ Partial Class NacinPlacanjaZingF
         Me.txtKorisnickoIme.Name = "txtKorisnickoIme"
         Me.txtKorisnickoIme.Properties.AppearanceFocused.BackColor = System.Drawing.Color.FromArgb(CType(CType(181, Byte), Integer), CType(CType(190, Byte), Integer), CType(CType(214, Byte), Integer))
         Me.txtKorisnickoIme.Properties.AppearanceFocused.Options.UseBackColor = True
-        Me.txtKorisnickoIme.Properties.MaxLength = 6
-        Me.txtKorisnickoIme.Properties.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
+        Me.txtKorisnickoIme.Properties.MaxLength = 0
+        Me.txtKorisnickoIme.Properties.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtKorisnickoIme.Size = New System.Drawing.Size(429, 20)
         Me.txtKorisnickoIme.TabIndex = 6
         '
