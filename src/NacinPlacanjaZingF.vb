@@ -59,8 +59,15 @@ Public Class NacinPlacanjaZingF
                 Exit Sub
             End If
 
+            Dim iPIN As Integer
+            If Not Integer.TryParse(txtPIN.Text, iPIN) Then
+                WarningMessage(LR(176, -1) & vbNewLine & " - " & lblPIN.Text & vbNewLine & vbNewLine & LR(352, -1))
+                txtPIN.Focus()
+                Exit Sub
+            End If
+
             Dim myZING As New classZING
-            myZING.SnimiPostavke(txtServer.Text, txtKorisnickoIme.Text, CInt(txtPIN.Text), chkPOSQR.Checked)
+            myZING.SnimiPostavke(txtServer.Text, txtKorisnickoIme.Text, iPIN, chkPOSQR.Checked)
             myZING.Dispose()
 
             ' The shared zing values are updated after saving so the rest of the program uses the
@@ -80,7 +87,7 @@ Public Class NacinPlacanjaZingF
             End If
 
 
-            If String.IsNullOrWhiteSpace(txtNoviPin.Text) Then
+            If Not Integer.TryParse(txtNoviPin.Text, 0) Then
                 If String.IsNullOrWhiteSpace(sPoruka) Then
                     sPoruka = LR(176, -1) & vbNewLine
                     objKontrola = txtNoviPin
@@ -108,6 +115,7 @@ Public Class NacinPlacanjaZingF
                         sOdgovor = "Greška kod prijave. Provjerite da li radi ZING server!"
                     End If
                     ErrorMessage(sOdgovor)
+                    myZING.Dispose()
                     Exit Sub
                 End If
             End If
@@ -195,6 +203,7 @@ Public Class NacinPlacanjaZingF
                     sOdgovor = "Greška kod prijave. Provjerite da li radi ZING server!"
                 End If
                 ErrorMessage(sOdgovor)
+                myZING.Dispose()
                 Exit Sub
             End If
         End If
