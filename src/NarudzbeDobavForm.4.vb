@@ -285,6 +285,7 @@ Partial Public Class NarudzbeDobavForm
             ' Example: NV 80, VPV 100 and MPV 117 give a margin of 20 and a tax of 17.
             .P26_RMS_IZLAZMARZAV = .P27_RMS_IZLAZVPV - .P25_RMS_IZLAZNV
             .P28_RMS_IZLAZPOREZV = .P29_RMS_IZLAZMPV - .P27_RMS_IZLAZVPV
+            .P33_RMS_DODATNIOPIS = NullToPrazno(dr("RMS_DODATNIOPIS"))
             .P34_RMS_POS_PRINTORDER = 0
             .P35_RMS_POS_UDIOZAVODA = CDec(dr("RMS_POS_UDIOZAVODA"))
             .P36_RMS_POS_DOKTOR = ""
