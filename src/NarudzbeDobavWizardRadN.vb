@@ -137,7 +137,7 @@ Public Class NarudzbeDobavWizardRadN
         ' Setting ItemIndex raises EditValueChanged, so PopulateStanjeOdPomocnog already runs
         ' during load while dtSta has no rows.
         If dtSklad.Rows.Count > 0 Then LookUpSkladista.ItemIndex = 0
-        myDT.Dispose()
+        If myDT IsNot Nothing Then myDT.Dispose()
     End Sub
 
 
@@ -181,12 +181,14 @@ Public Class NarudzbeDobavWizardRadN
                     ' A message from any work order stops the loop; rows merged from earlier
                     ' orders stay in dtSta.
                     If Not String.IsNullOrWhiteSpace(sPoruka) Then
+                        srvData.Close()
                         ErrorMessage(sPoruka)
                         Exit Sub
                     End If
                 Next
                 srvData.Close()
             Catch ex As Exception
+                srvData.Abort()
                 GlobalServiceMessage(Me.Name & "-PopulateGridStaRN", ex.ToString)
                 Exit Sub
             End Try
@@ -199,7 +201,9 @@ Public Class NarudzbeDobavWizardRadN
                 ' Main warehouse stock comes from mySklad, which the caller sets before showing
                 ' the form.
                 oStavke = srvStanje.StanjeArtikalaSvihNaSkladistu(gFirmaGUID, mySklad, Now(), CStr(1))
+                srvStanje.Close()
             Catch ex As Exception
+                srvStanje.Abort()
                 GlobalServiceMessage(Me.Name & "-PopulateStanje", ex.ToString)
                 Exit Sub
             End Try
@@ -267,7 +271,9 @@ Public Class NarudzbeDobavWizardRadN
             Try
                 ' SKL_ID must fit in a Short for this conversion.
                 oStanje = srv.StanjeArtikalaSvihNaSkladistu(gFirmaGUID, CShort(LookUpSkladista.EditValue), Now(), CStr(1))
+                srv.Close()
             Catch ex As Exception
+                srv.Abort()
                 GlobalServiceMessage(Me.Name & "-PopulateStanje", ex.ToString)
                 Exit Sub
             End Try
@@ -314,6 +320,12 @@ Public Class NarudzbeDobavWizardRadN
             Next
 
             PopulateGridStavke()
+            If lsSta.Count > 0 AndAlso Not dtSta.Columns.Contains("ZANARUCIT") Then
+                dtSta.Dispose()
+                dtSta = New DataTable("Materijal")
+                lsSta.Clear()
+                Exit Sub
+            End If
             myStep = 1
             GCKolicina.Visible = True
             LookUpSkladista.Visible = True
@@ -336,6 +348,7 @@ Public Class NarudzbeDobavWizardRadN
                 Dim dsSta As New DataSet("ZaNarucit")
                 dsSta.Tables.Add(myView.ToTable.Copy)
                 sPoruka = srvRM.NarudzbeDob_RadniNalog(gFirmaGUID, myZagID, dsSta)
+                srvRM.Close()
 
                 ' A non-empty message is shown as an error and the form stays at step 1, so the
                 ' same lines can be sent again.
@@ -344,6 +357,7 @@ Public Class NarudzbeDobavWizardRadN
                     Exit Sub
                 End If
             Catch ex As Exception
+                srvRM.Abort()
                 GlobalServiceMessage(Me.Name & "-KreiranjeStavki", ex.ToString)
                 Exit Sub
             End Try
