@@ -116,6 +116,7 @@ Public Class NarudzbeDobavWizardZag
 
         Catch ex As Exception
             GlobalServiceMessage("PopulateGridNeobradjenihKorpi", ex.ToString)
+            WService.Abort()
         End Try
     End Sub 'PopulateGrid
 
@@ -151,6 +152,7 @@ Public Class NarudzbeDobavWizardZag
             End If
         Catch ex As Exception
             GlobalServiceMessage("ZbirneNarudzbe-PopulateGridAktivne", ex.ToString)
+            WService.Abort()
         End Try
     End Sub 'PopulateGrid
 
@@ -215,18 +217,23 @@ Public Class NarudzbeDobavWizardZag
                     WService.Close()
                 Else
                     WarningMessage("Morate imati aktivnu zbirnu narudžbu!")
+                    Exit Sub
                 End If
             Catch ex As Exception
                 GlobalServiceMessage("ZbirneNarudzbe-DodajNarudzbu", ex.ToString)
+                WService.Abort()
+                Exit Sub
             End Try
         Else
             OpcijaNijeDostupnaUOffLine()
+            Exit Sub
         End If
         If bUspioDodavanje = False Then
             WarningMessage("Greška prilikom dodavanja narudzbe!")
             Exit Sub
         End If
 
+        Call PopulateGridNeobradjenihKorpi()
         Call PopulateGridAktivne()
         Call OKMessage("Zbirna narudžba osvježena!" & vbNewLine & "Pregledajte nove tražene količine!")
     End Sub
@@ -241,7 +248,7 @@ Public Class NarudzbeDobavWizardZag
     Private Sub btnNovaZbirna_Click(sender As Object, e As EventArgs) Handles btnNovaZbirna.Click
         Dim helperBoo As Object = Nothing
         Dim red As DataRow
-        Dim brojselektiranih = selektiranO.SelectedCount
+        Dim brojselektiranih = If(selektiranO Is Nothing, 0, selektiranO.SelectedCount)
 
         If brojselektiranih = 0 Then
             WarningMessage(LR(175, -1)) 'NISTE SELEKTIRALI NISTA!
@@ -275,6 +282,7 @@ Public Class NarudzbeDobavWizardZag
                 WService.Close()
             Catch ex As Exception
                 GlobalServiceMessage("ZbirneNarudzbe-NovaNarudzba", ex.ToString)
+                WService.Abort()
             End Try
         Else
             OpcijaNijeDostupnaUOffLine()
@@ -334,11 +342,13 @@ Public Class NarudzbeDobavWizardZag
                     End If
                 Catch ex As Exception
                     GlobalServiceMessage("ZbirneNarudzbe-SkiniNarudzbuSaAktivne", ex.ToString)
+                    WService.Abort()
                     ' Treats an exception as failure so the grid is not reloaded.
                     bUspioBrisanje = False
                 End Try
             Else
                 OpcijaNijeDostupnaUOffLine()
+                Exit Sub
             End If
             If bUspioBrisanje = False Then
                 WarningMessage("Greška prilikom skidanja narudžbe!")
@@ -404,6 +414,7 @@ Public Class NarudzbeDobavWizardZag
 
             Catch ex As Exception
                 GlobalServiceMessage("ZbirneNarudzbe-ZakljuciNarudzbu", ex.ToString)
+                WService.Abort()
             End Try
         Else
             OpcijaNijeDostupnaUOffLine()
@@ -430,6 +441,7 @@ Public Class NarudzbeDobavWizardZag
                     End If
                 Catch ex As Exception
                     GlobalServiceMessage("ZbirneNarudzbe-osvjeziKolicine", ex.ToString)
+                    WService.Abort()
                 End Try
             Else
                 OpcijaNijeDostupnaUOffLine()
