@@ -121,6 +121,7 @@ Partial Public Class NarudzbeDobavZbirna
                 Me.GCSta.DataSource = Nothing
             End If
         Catch ex As Exception
+            ws.Abort()
             GlobalServiceMessage("NarudzbeDobavZbirne-PopulateGridStavki", ex.ToString)
         End Try
     End Sub
@@ -133,11 +134,11 @@ Partial Public Class NarudzbeDobavZbirna
             ' Price-list rows match on the original number or on the article code. When there is
             ' no original number, only the code is used.
             If Not String.IsNullOrWhiteSpace(OriginalBroj) Then
-                izraz = "(CD_ORGBROJ='" & OriginalBroj & "')"
+                izraz = "(CD_ORGBROJ='" & OriginalBroj.Replace("'", "''") & "')"
             End If
             If String.IsNullOrWhiteSpace(izraz) Then
-                izraz = "(CD_SIFRA='" & ZaSifru & "')"
-            Else : izraz = izraz & "OR (CD_SIFRA='" & ZaSifru & "')"
+                izraz = "(CD_SIFRA='" & ZaSifru.Replace("'", "''") & "')"
+            Else : izraz = izraz & "OR (CD_SIFRA='" & ZaSifru.Replace("'", "''") & "')"
             End If
             dvCjeneKodDobavljaca = New DataView(puniCjenovnikDobavljacaDT, izraz, "Dobavljac", DataViewRowState.CurrentRows)
             Me.GCCjenDobav.DataSource = dvCjeneKodDobavljaca
@@ -314,7 +315,7 @@ Partial Public Class NarudzbeDobavZbirna
             Dim myRow As DataRow
             myRow = lView.GetDataRow(info.RowHandle)
             If myRow IsNot Nothing Then
-                DetaljiNarudzbeZaArtikal(myID, CInt(myRow("NAS_ID")), CStr(myRow("NAS_SIFRA")), CStr(myRow("ART_NAZIV")), CDec(myRow("NAS_KOLICINA")), CDec(myRow("NAS_NARUCITI")), CDec(myRow("NAS_PRENOS")), CDec(myRow("NAS_ZAOSTATAK")), CDec(myRow("NAS_ODBIJENO")))
+                DetaljiNarudzbeZaArtikal(myID, CInt(myRow("NAS_ID")), CStr(myRow("NAS_SIFRA")), CStr(myRow("ART_NAZIV")), CDec(myRow("NAS_KOLICINA")), CDec(myRow("NAS_NARUCITI")), NullToNula(myRow("NAS_PRENOS")), NullToNula(myRow("NAS_ZAOSTATAK")), NullToNula(myRow("NAS_ODBIJENO")))
             End If
         End If
     End Sub
@@ -467,7 +468,7 @@ Partial Public Class NarudzbeDobavZbirna
                 FocusedRowHandle = artikliView.LocateByValue(FocusedRowHandle, Me.colNAS_ID, CInt(Me.lblNASID.Text))
                 If Not FocusedRowHandle = Int32.MinValue Then
                     Dim plusKol As Decimal
-                    plusKol = CDec(GVSta.GetRowCellValue(FocusedRowHandle, colNAS_NARUCITI))
+                    plusKol = NullToNula(GVSta.GetRowCellValue(FocusedRowHandle, colNAS_NARUCITI))
                     If isNew Then
                         ' A new line adds the entered quantity to what the article already had
                         ' ordered.
