@@ -58,6 +58,7 @@ Public Class NarudzbeDobavZbirnaNarKol
             End If
 
         Catch EX As Exception
+            ws.Abort()
             GlobalServiceMessage("NarudzbeDobavZbirnaNarKol-PopulateGrid", EX.ToString)
         End Try
 
