@@ -42,6 +42,7 @@ Public Class NarudzbeKupacaImportExcel
         Dim SifraArtikla As String = ""
         Dim xDateFilte As String = "#" & Year(DatumDokumenta) & "/" & Month(DatumDokumenta) & "/" & DateAndTime.Day(DatumDokumenta) & "#"
         Try
+            DrugiD = xDT.Rows.Count
             ClientSimple(0, xDT.Rows.Count, "INIT", "")
 
             ' Clone copies only the structure of the cached table, so the new rows have exactly
@@ -98,6 +99,7 @@ Public Class NarudzbeKupacaImportExcel
 
                         End If
                         xPostoPor = 0
+                        xCijNakPoreza = xCijBezPoreza
                     Else
                         xTarifa = xArt.Tarifa
                         xPostoPor = xArt.PorezPos
