@@ -65,6 +65,8 @@ Public Class NarudzbeOdUgovoraForm
             pokusaj1 = True
         Catch ex As Exception
             ModPomocneFunkcije.GlobalServiceMessage("NarudzbeOdUgovoraForm-PopulateGrid", ex.ToString)
+            btnNastavi.Enabled = False
+            Exit Sub
         Finally
             ' Close is reached only after a successful call, so any failure ends in Abort and the
             ' client is not left open.
@@ -161,13 +163,14 @@ Public Class NarudzbeOdUgovoraForm
             End If
         Catch ex As Exception
             ModPomocneFunkcije.GlobalServiceMessage("NarudzbeOdUgovoraForm-Nastavi", ex.ToString)
+            Exit Sub
         Finally
             If Not pokusaj1 Then
                 ws3.Abort()
             End If
         End Try
 
-        ' Runs whether the save succeeded, warned or threw.
+        ' Runs whether the save succeeded or warned.
         If Me.myRepopulateCallback IsNot Nothing Then
             myRepopulateCallback.Invoke()
         End If
