@@ -44,6 +44,7 @@ Public Class NarudzbeZbirnaArhiva
             End If
 
         Catch ex As Exception
+            client.Abort()
             ' On failure the grid keeps its previous rows.
             GlobalServiceMessage("ZbirneNarudzbeArhiva-PopulateGrid", ex.ToString)
         End Try
