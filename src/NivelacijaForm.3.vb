@@ -226,6 +226,12 @@ Partial Public Class NivelacijaForm
                     Call SetHourGlass(False)
                     Call GlobalServiceMessage("Nivelacija_Import_Excel_Novi_CallBack", ex.ToString)
                     Exit Sub
+                Finally
+                    If server.State = ServiceModel.CommunicationState.Faulted Then
+                        server.Abort()
+                    Else
+                        server.Close()
+                    End If
                 End Try
                 ds.Dispose()
 
@@ -281,7 +287,7 @@ Partial Public Class NivelacijaForm
         Dim strNaziv As String = String.Empty
         ' The unit defaults to the warehouse's SKH_OBRJED. When that is empty,
         ' GetObrJedPrvuNasilno supplies one and its name.
-        Dim strOBJ As String = CStr(classSklad.cacheSklad.Rows.Find(_Konto)("SKH_OBRJED"))
+        Dim strOBJ As String = NullToPrazno(classSklad.cacheSklad.Rows.Find(_Konto)("SKH_OBRJED"))
         If String.IsNullOrEmpty(strOBJ) = True Then
             strOBJ = classObrJed.GetObrJedPrvuNasilno(strNaziv)
         Else
@@ -460,9 +466,9 @@ Partial Public Class NivelacijaForm
             WarningMessage(LR(2180, -1))
             Exit Sub
         End If
-        ' The guard is the same as when editing a header: with no real header row focused, no item
-        ' can be added.
-        If GVZag.FocusedRowHandle = Integer.MinValue Or GVZag.FocusedRowHandle = -2147483646 Then Exit Sub
+        ' As when editing a header, with no real header row focused no item can be added; a group
+        ' row names no header either.
+        If GVZag.FocusedRowHandle = Integer.MinValue Or GVZag.FocusedRowHandle = -2147483646 Or GVZag.IsGroupRow(GVZag.FocusedRowHandle) Then Exit Sub
 
         zagId = GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colRMZ_ID)
 
