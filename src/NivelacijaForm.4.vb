@@ -169,6 +169,7 @@ Partial Public Class NivelacijaForm
                 ' example, 100.00 at 25 % gives 25.00.
                 txtPorez.Tag = (ceNovaCijena.EditValue * CDec(txtPorezPos.Text)) / 100D
                 txtPorez.Text = FormatNumber(txtPorez.Tag, 2)
+                txtVPC.Text = FormatNumber(ceNovaCijena.EditValue, gZ)
                 txtMarza.Text = FormatNumber(CDec(txtVPC.Text) - CDec(txtNC.Text), gZ)
             End If
 
@@ -260,9 +261,9 @@ Partial Public Class NivelacijaForm
         ' stays as it was.
         classRMZag.Delete(broj_dokumenta, dokumentImaUVozilu, _vrstaDokumenta)
 
-        For Each myRowIndex In GVZag.GetSelectedRows
-            dtZag.Rows.Remove(GVZag.GetDataRow(myRowIndex))
-        Next myRowIndex
+        For Each drZag As DataRow In Array.ConvertAll(GVZag.GetSelectedRows, Function(h As Integer) GVZag.GetDataRow(h))
+            dtZag.Rows.Remove(drZag)
+        Next drZag
 
         GCZag.RefreshDataSource()
 
@@ -328,9 +329,9 @@ Partial Public Class NivelacijaForm
 
         classRMSta.Delete(broj_stavke, 0)
 
-        For Each myRowIndex In GVSta.GetSelectedRows
-            dtSta.Rows.Remove(GVSta.GetDataRow(myRowIndex))
-        Next myRowIndex
+        For Each drSta As DataRow In Array.ConvertAll(GVSta.GetSelectedRows, Function(h As Integer) GVSta.GetDataRow(h))
+            dtSta.Rows.Remove(drSta)
+        Next drSta
 
         GCSta.RefreshDataSource()
 
