@@ -22,7 +22,7 @@ Partial Public Class NivelacijaForm
         ' A unit code typed in with no name resolved for it counts as an invalid entry, not as a
         ' missing one.
         If String.IsNullOrWhiteSpace(lbnObrJed.Text) And Not String.IsNullOrWhiteSpace(txtObrJed.Text) Then
-            poruka = LR(177) & vbNewLine
+            poruka = poruka & LR(177) & vbNewLine
             poruka = poruka & " - " & lblObrJed.Text & vbNewLine
             If ControlSaGreskom Is Nothing Then
                 ControlSaGreskom = txtObrJed
