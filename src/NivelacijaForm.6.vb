@@ -412,11 +412,12 @@ Partial Public Class NivelacijaForm
     End Sub
 
     Private Sub lblNapomena_Click(sender As Object, e As EventArgs) Handles lblNapomena.Click
-        Dim frm = New NapomeneForm()
-        frm.SetNapomeneCallBack = AddressOf NapomenaCalledBack
-        frm.VrstaPoziva = modConstants.VrstaPozivaEnum.Naziv
-        frm.ShowDialog(Me)
-        frm.Close()
+        Using frm = New NapomeneForm()
+            frm.SetNapomeneCallBack = AddressOf NapomenaCalledBack
+            frm.VrstaPoziva = modConstants.VrstaPozivaEnum.Naziv
+            frm.ShowDialog(Me)
+            frm.Close()
+        End Using
     End Sub
 
     Private Sub NapomenaCalledBack(ByVal Napomena As String)
