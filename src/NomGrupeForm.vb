@@ -374,7 +374,7 @@ Public Class NomGrupeForm
             Dim isRemoved As Boolean = False
 
             If myNomGrupa <> "" Then
-                ShowYesNo(LR(2362) & " " & myNomGrupa & " - " & GView.GetRowCellValue(GView.FocusedRowHandle, colGRUPA), "", LR(21), False)
+                ShowYesNo(LR(2362) & " " & myNomGrupa & " - " & GView.GetRowCellValue(GView.FocusedRowHandle, colNAZIV), "", LR(21), False)
 
                 ' gYesNo holds the answer from ShowYesNo.
                 If gYesNo = False Then Exit Sub
@@ -399,15 +399,15 @@ Public Class NomGrupeForm
         Dim myCurrentReportTitle As String = Me.Text
         Dim myCopyright As String = My.Application.Info.Copyright
         Dim myPageAndCount As String = "[Page # of Pages #]"
-        ' Only the first letter of the surname is used, so an empty surname makes Substring throw.
-        Dim myPrintDateTime As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        ' Only the first letter of the surname is used.
+        Dim myPrintDateTime As String = GetUser.Ime & " " & Microsoft.VisualBasic.Left(GetUser.Prezime, 1) & ". "
 
         ' The print date and time are added only when the firm setting asks for dates on
         ' documents.
         If GetFirma.DatumNaDokumentima Then
-            myPrintDateTime = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            myPrintDateTime = GetUser.Ime & " " & Microsoft.VisualBasic.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            myPrintDateTime = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            myPrintDateTime = GetUser.Ime & " " & Microsoft.VisualBasic.Left(GetUser.Prezime, 1) & ". "
         End If
 
         Dim phf As PageHeaderFooter = TryCast(PrintableComponent1.PageHeaderFooter, PageHeaderFooter)
@@ -433,7 +433,6 @@ Public Class NomGrupeForm
         textBrick.StringFormat = New BrickStringFormat(StringAlignment.Center)
 
         e.Graph.DrawString(GetFirma.FirmaIme, Color.Black, New RectangleF(0, 0, 150, 25), BorderSide.None).Font = New Font("Tahoma", 8.25, FontStyle.Regular)
-        textBrick.StringFormat = New BrickStringFormat(StringAlignment.Near)
     End Sub
 
     Private Sub Snimi()
@@ -695,12 +694,12 @@ Public Class NomGrupeForm
 
                             Call SetHourGlass(True)
 
-                            Ds.ReadXml(OpenFileName)
                             Dim CloudClientManager As New CloudDocumentManager.CloudDocumentManagerClient
                             CloudClientManager.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
                             CloudClientManager.ClientCredentials.UserName.Password = gAutoLoginPassword
                             CloudClientManager.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudDocumentManager"))
                             Try
+                                Ds.ReadXml(OpenFileName)
                                 myError = CloudClientManager.Import_Sifrarnik(gFirmaGUID, 4, Ds, False)
                                 CloudClientManager.Close()
 
@@ -714,15 +713,17 @@ Public Class NomGrupeForm
                                     Call classNomGrupe.QueueNomGrupe(1)
                                 End If
                             Catch ex As Exception
-                                WarningMessage(ex.Message)
+                                myError = ex.Message
+                                WarningMessage(myError)
                             Finally
                                 ' The DataSet is disposed whether or not the service call fails.
                                 Ds.Dispose()
+                                CloudClientManager.Abort()
                             End Try
 
                             Call SetHourGlass(False)
 
-                            Call OKMessage(LR(956))
+                            If String.IsNullOrEmpty(myError) Then Call OKMessage(LR(956))
                         End If
                 End Select
 
