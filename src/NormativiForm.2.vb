@@ -228,7 +228,7 @@ Partial Public Class NormativiForm
 
         GCZag.DataSource = dvZag
         GVZag.ClearSelection()
-        If dtZag.Rows.Count > 0 Then
+        If dvZag.Count > 0 Then
             GVZag.FocusedRowHandle = 0 : GVZag.SelectRow(0)
         Else
             ' With no headers, items are loaded for -1 directly, so the item grid and the buttons
