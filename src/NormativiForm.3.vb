@@ -48,7 +48,9 @@ Partial Public Class NormativiForm
             e.Handled = True
             CType(e, CustomDrawObjectEventArgs).Painter.DrawObject(e.Info)
             Dim R As Rectangle = e.Bounds
-            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), R)
+            Using fillBrush As New SolidBrush(Color.FromArgb(100, 255, 0, 0))
+                e.Cache.FillRectangle(fillBrush, R)
+            End Using
             R.Height = R.Height - 1
             R.Width = R.Width - 1
             e.Cache.DrawRectangle(Pens.Red, R)
@@ -80,7 +82,9 @@ Partial Public Class NormativiForm
             e.Handled = True
             CType(e, CustomDrawObjectEventArgs).Painter.DrawObject(e.Info)
             Dim R As Rectangle = e.Bounds
-            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), R)
+            Using fillBrush As New SolidBrush(Color.FromArgb(100, 255, 0, 0))
+                e.Cache.FillRectangle(fillBrush, R)
+            End Using
             R.Height = R.Height - 1
             R.Width = R.Width - 1
             e.Cache.DrawRectangle(Pens.Red, R)
@@ -310,7 +314,7 @@ Partial Public Class NormativiForm
         ' An empty name label next to a filled code means the code was not matched, so it is
         ' reported as invalid rather than missing.
         If String.IsNullOrWhiteSpace(lbnSifra2.Text) And Not String.IsNullOrWhiteSpace(txtSifra2.Text) Then
-            textError = modPomocneFunkcije.LR(177) & vbNewLine 'neispravno popunjeno:
+            textError = textError & modPomocneFunkcije.LR(177) & vbNewLine 'neispravno popunjeno:
             textError = textError & " - " & lblSifra2.Text & vbNewLine
             If firstFocus Is Nothing Then firstFocus = txtSifra2
         End If
