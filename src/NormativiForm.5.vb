@@ -486,6 +486,12 @@ Partial Public Class NormativiForm
                     SetHourGlass(False)
                     GlobalServiceMessage("NormativStavke_ImportExcel_Novi", ex.ToString)
                     Exit Sub
+                Finally
+                    Try
+                        ClientWCF.Close()
+                    Catch
+                        ClientWCF.Abort()
+                    End Try
                 End Try
                 PopulateGridStavke(myNOZ_ID)
 
