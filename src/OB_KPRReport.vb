@@ -52,8 +52,12 @@ Partial Public Class OB_KPRReport
         Catch ex As Exception
             lGreska = ex.Message
         Finally
-            ' Close runs whether or not the call succeeded.
-            portTypeSimpleService.Close()
+            ' The client is closed, or aborted if faulted, whether or not the call succeeded.
+            If portTypeSimpleService.State = ServiceModel.CommunicationState.Faulted Then
+                portTypeSimpleService.Abort()
+            Else
+                portTypeSimpleService.Close()
+            End If
         End Try
 
         ' On any error only the title shows it, and the other fields keep their designer values.
