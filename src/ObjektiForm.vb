@@ -342,11 +342,11 @@ Public Class ObjektiForm
         header3 = ""
         footer1 = My.Application.Info.Copyright
         footer2 = "[Page # of Pages #]"
-        footer3 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        footer3 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         If GetFirma.DatumNaDokumentima = True Then
-            footer3 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now()
+            footer3 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now()
         Else
-            footer3 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            footer3 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
         Dim ph As PageHeaderFooter = TryCast(PrintableComponentLink1.PageHeaderFooter, PageHeaderFooter)
         ph.Header.Content.Clear()
@@ -377,6 +377,7 @@ CloseIt:
         If vrati = "" Then
             dsMain.Tables(0).Rows.Remove(GView.GetDataRow(myRowIndex))
             If myRowIndex > 0 And dvMain.Count > 0 Then GView.SelectRow(myRowIndex - 1)
+            ButtonsEnabled()
         End If
     End Sub
     Private Sub PopulateComboOpcije()
@@ -531,18 +532,21 @@ CloseIt:
         ' before the required-field check, so its message shows first.
         If Not PovezanoSkladiste = "" Then
             WarningMessage("Povezane maloprodaju ne mogu biti Front Desk ili Minibar/Extra skladište: " & PovezanoSkladiste)
+            myObjekti.Dispose()
             Return False
         End If
 
         If Not LinijeGreske = "" Then
             WarningMessage(LinijeGreske & vbCrLf & LR(352))
             sMsg2.Focus()
+            myObjekti.Dispose()
             Return False
         End If
 
         If Not IsNumeric(txtID.Text) Then
             MsgBox(lblID.Text & " mora biti broj!")
             txtID.Focus()
+            myObjekti.Dispose()
             Return False
         End If
         ' Rewrites the ID in its integer form, so "007" becomes "7". The form row and the saved
@@ -583,6 +587,7 @@ CloseIt:
             Else
                 txtNaziv.SelectAll() : txtNaziv.Focus()
             End If
+            myObjekti.Dispose()
             Return False
         End If
         myObjekti.Dispose()
