@@ -92,7 +92,11 @@ Public Class ObracunPlataInvalidi
         End Try
     End Function
     Private Sub Racunaj()
-        ceBrojInvalidaPotrebih.EditValue = ceBrojZaposlenih.EditValue / ceSvakih.EditValue
+        If ceSvakih.EditValue Is Nothing OrElse IsDBNull(ceSvakih.EditValue) OrElse ceSvakih.EditValue = 0 Then
+            ceBrojInvalidaPotrebih.EditValue = 0
+        Else
+            ceBrojInvalidaPotrebih.EditValue = ceBrojZaposlenih.EditValue / ceSvakih.EditValue
+        End If
         If ceBrojInvalidaPotrebih.EditValue < 0 Then ceBrojInvalidaPotrebih.EditValue = 0
         ' Only whole required places count, minus the disabled workers already employed. For
         ' example, 40 employees at 16 per place gives 2.5, truncated to 2, and minus 1 employed
