@@ -18,6 +18,7 @@ Public Class ObracunPlataPostoForm
         Resursi()
         PopulateComboOpcije()
         PopulateGRID()
+        If System.IO.File.Exists(putDoXML) Then PG.RestoreLayoutFromXml(putDoXML)
         MyLoading = False
     End Sub
 
@@ -52,10 +53,12 @@ Public Class ObracunPlataPostoForm
                 Return
             End If
         Catch webEx As Net.WebException
+            bl.Abort()
             retValue = Nothing
             GlobalServiceMessage("classObracunPlata-PopulateGrid", webEx.ToString)
             Return
         Catch ex As Exception
+            bl.Abort()
             retValue = Nothing
             GlobalServiceMessage("classObracunPlata-PopulateGrid2", ex.ToString)
             Return
@@ -176,6 +179,7 @@ Public Class ObracunPlataPostoForm
                 End If
             Next
         Next
+        If PG.DataSource Is Nothing Then Return
         Dim myData As New DataTable
         ' The removal works on a copy, so the grid keeps its zero rows if the dialog stays open.
         myData = CType(PG.DataSource, DataTable).Copy
