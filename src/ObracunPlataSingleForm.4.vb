@@ -180,10 +180,10 @@ Partial Public Class ObracunPlataSingleForm
         Dim ID As Integer = GViewObustave.GetRowCellValue(GViewObustave.FocusedRowHandle, colPLO_ID)
 
         txtNazivOsnovice.Text = GViewObustave.GetRowCellValue(GViewObustave.FocusedRowHandle, colPLO_OPIS)
-        txtPozivNaBroj.Text = GViewObustave.GetRowCellValue(GViewObustave.FocusedRowHandle, colPLO_POZIVNABROJ)
+        txtPozivNaBroj.Text = NullToPrazno(GViewObustave.GetRowCellValue(GViewObustave.FocusedRowHandle, colPLO_POZIVNABROJ))
         ceStopa_ili_Iznos.EditValue = FMDec(GViewObustave.GetRowCellValue(GViewObustave.FocusedRowHandle, colPLO_IZNOSRATE), 2)
-        ' Only the account number goes through NullToPrazno. The other deduction fields are
-        ' assigned as they come from the row.
+        ' Only the reference number and the account number go through NullToPrazno. The other
+        ' deduction fields are assigned as they come from the row.
         txtBrojRacuna.Text = NullToPrazno(GViewObustave.GetRowCellValue(GViewObustave.FocusedRowHandle, colPLO_BROJRACUNA))
     End Sub
 
