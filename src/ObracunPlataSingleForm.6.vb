@@ -61,7 +61,7 @@ Partial Public Class ObracunPlataSingleForm
             Dim GetStopaPoreza As Decimal
 
             If cePorezPosto.EditValue <> 0D Then
-               GetStopaPoreza = (cePorezPosto.EditValue + 100) / (cePorezPosto.EditValue * 100)
+               GetStopaPoreza = cePorezPosto.EditValue / (100 - cePorezPosto.EditValue)
             Else
                GetStopaPoreza = 0
             End If
