@@ -50,7 +50,9 @@ Partial Public Class ObrazacKCM
                     WarningMessage(strError)
                 End If
                 myService.Close()
+                If myDS Is Nothing OrElse myDS.Tables.Count = 0 Then Return
             Catch ex As Exception
+                myService.Abort()
                 GlobalServiceMessage("ObrazacKCV_LReport", ex.ToString)
                 ' If the service call fails, the constructor stops here, so no labels, formats or
                 ' data are set on the report.
@@ -70,10 +72,13 @@ Partial Public Class ObrazacKCM
         fldUlaz.DataBindings(0).FormatString = "{0:n" & gK & "}"
         fldFC.DataBindings(0).FormatString = "{0:n" & gNC & "}"
         fldNC.DataBindings(0).FormatString = "{0:n" & gNC & "}"
-        ' The result table must have at least one row, because the warehouse header is looked up
-        ' from the first row only. The same header text is then written on each pass of the loop
+        ' The warehouse header is looked up from the first row only, when the result table has
+        ' rows. The same header text is then written on each pass of the loop
         ' below.
-        Dim myRow As DataRow = classSklad.cacheSklad.Rows.Find(myDS.Tables(0).Rows(0).Item("RMZ_SKLADISTE"))
+        Dim myRow As DataRow = Nothing
+        If myDS.Tables(0).Rows.Count > 0 Then
+            myRow = classSklad.cacheSklad.Rows.Find(myDS.Tables(0).Rows(0).Item("RMZ_SKLADISTE"))
+        End If
         Dim myI As Integer
         Dim myM As Decimal = 0
         For myI = 0 To myDS.Tables(0).Rows.Count - 1
@@ -127,10 +132,9 @@ Partial Public Class ObrazacKCM
         txtMojaFirma.Text = GetFirma.FirmaIme & ", " & GetFirma.Adresa & ", " & GetFirma.GradIme & ", JIB:" & GetFirma.JIB & ", PIB:" & GetFirma.PIB
         txtCopyRight.Text = My.Application.Info.Copyright.ToString
         If GetFirma.DatumNaDokumentima Then
-            ' The surname must not be empty, or Substring(0, 1) throws.
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
     End Sub
 
