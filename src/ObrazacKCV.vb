@@ -79,15 +79,20 @@ Partial Public Class ObrazacKCV
             Try
                 Izvjestaji1 = target.PrintReportsKalkulacija(gFirmaGUID, RMZ_ID, LayoutRobno, PodVD, Greska)
 
-                ' The service reports its own errors through Greska. A warning is shown, but
-                ' loading goes on with whatever dataset came back.
+                ' The service reports its own errors through Greska. A warning is shown, and
+                ' loading goes on with whatever dataset came back when it holds any rows.
                 If Not String.IsNullOrEmpty(Greska) Then
                     WarningMessage(Greska)
+                    If Izvjestaji1 Is Nothing OrElse Izvjestaji1.Tables.Count = 0 OrElse Izvjestaji1.Tables(0).Rows.Count = 0 Then
+                        target.Close()
+                        Exit Sub
+                    End If
 
                 End If
 
                 target.Close()
             Catch ex As Exception
+                target.Abort()
                 GlobalServiceMessage("ObrazacKCV_LReport", ex.ToString)
 
                 ' On a call failure the constructor stops here, so the report keeps only its
@@ -114,9 +119,9 @@ Partial Public Class ObrazacKCV
         fldNC.DataBindings(0).FormatString = "{0:n" & gNC & "}"
         fldVPC.DataBindings(0).FormatString = "{0:n" & gZ & "}"
 
-        ' The warehouse is looked up from the first row only, so the table must hold at least one
-        ' row and all lines are shown under that warehouse.
-        Row = classSklad.cacheSklad.Rows.Find(Izvjestaji1.Tables(0).Rows(0)("RMZ_SKLADISTE"))
+        ' The warehouse is looked up from the first row only, when the table holds rows, and all
+        ' lines are shown under that warehouse.
+        If Izvjestaji1.Tables(0).Rows.Count > 0 Then Row = classSklad.cacheSklad.Rows.Find(Izvjestaji1.Tables(0).Rows(0)("RMZ_SKLADISTE"))
 
         For z As Integer = 0 To Izvjestaji1.Tables(0).Rows.Count - 1
             If Row IsNot Nothing Then
@@ -189,10 +194,9 @@ Partial Public Class ObrazacKCV
         txtMojaFirma.Text = GetFirma.FirmaIme & ", " & GetFirma.Adresa & ", " & GetFirma.GradIme
         txtCopyRight.Text = My.Application.Info.Copyright.ToString
         If GetFirma.DatumNaDokumentima Then
-            ' Substring(0, 1) needs a non-empty surname.
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
     End Sub
 
