@@ -350,12 +350,12 @@ Public Class OpisiKnjizenjaForm
         Dim footer3 As String = My.Application.Info.Copyright
         Dim footer4 As String = "[Page # of Pages #]"
 
-        Dim footer5 As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim footer5 As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         ' The print time is added only when the company prints dates on documents.
         If GetFirma.DatumNaDokumentima Then
-            footer5 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            footer5 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            footer5 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            footer5 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         Dim phfPageFooter As PageHeaderFooter = TryCast(Me.PrintableComponent1.PageHeaderFooter, PageHeaderFooter)
@@ -583,6 +583,9 @@ Public Class OpisiKnjizenjaForm
                 GView.FocusedRowHandle = myRowIndex
             Catch ex As Exception
             End Try
+        Else
+            ' classOpisiKnjizenja.Snimi has put the cached row back; the edit stays open.
+            Exit Sub
         End If
 
         Sviraj("STAVKA")
