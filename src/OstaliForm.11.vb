@@ -70,7 +70,7 @@ Partial Public Class OstaliForm
 						MyNotePad(msg)
 						ShowYesNo("Ne postoje šifre u Cijenama za ovo skladište.", "Da li ste sigurni da želite nastaviti sa Importom?", "UPOZORENJE", False)
 						' gYesNo = 0 is the "No" answer, which aborts the import.
-						If gYesNo = 0 Then Exit Sub
+						If gYesNo = 0 Then SetHourGlass(False) : Exit Sub
 					End If
 
 					Cursor.Current = Cursors.WaitCursor
@@ -107,6 +107,12 @@ Partial Public Class OstaliForm
 						Cursor.Current = Cursors.Default
 						GlobalServiceMessage("ExcellCallBack_Simple", ex.ToString)
 						Exit Sub
+					Finally
+						Try
+							kl.Close()
+						Catch
+							kl.Abort()
+						End Try
 					End Try
 					PopulateGridStavke(GVZag.GetFocusedRowCellValue(colRMZ_ID))
 
@@ -141,6 +147,8 @@ Partial Public Class OstaliForm
 			txtIzlazVPV.Enabled = True
 			txtIzlazPorez.Enabled = True
 			ceIzlazMPV.Enabled = True
+			ceVPC.Enabled = True
+			ceMPC.Enabled = True
 		Else
 			txtUlazMarza.Enabled = False
 			txtUlazVPV.Enabled = False
@@ -381,9 +389,10 @@ Partial Public Class OstaliForm
 				' DoEvents lets the progress panel paint before the worker starts.
 				Application.DoEvents()
 				Dim rms As New classRMSta(Me, "StanjaPoSkladistima", Name)
+				Dim datDok As Object = Me.GVZag.GetFocusedRowCellValue(Me.colRMZ_DATDOK)
 				Me.stanjeArtiklaThread = New Thread(
 					Sub()
-						rms.StanjeArtiklaPoSkladistimaAsync(Me._Konto, ZaSifru, Me.GVZag.GetFocusedRowCellValue(Me.colRMZ_DATDOK), staId)
+						rms.StanjeArtiklaPoSkladistimaAsync(Me._Konto, ZaSifru, datDok, staId)
 					End Sub)
 				' As a background thread, it does not keep the application alive on exit.
 				Me.stanjeArtiklaThread.IsBackground = True
