@@ -205,7 +205,9 @@ Partial Public Class OstaliForm
             e.Handled = True
             e.Painter.DrawObject(e.Info)
             Dim bounds As Rectangle = e.Bounds
-            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), bounds)
+            Using b As New SolidBrush(Color.FromArgb(100, 255, 0, 0))
+                e.Cache.FillRectangle(b, bounds)
+            End Using
             ' The border is shrunk by one pixel so its right and bottom edges fall inside the
             ' cell.
             bounds.Height -= 1
@@ -240,7 +242,9 @@ Partial Public Class OstaliForm
             e.Handled = True
             e.Painter.DrawObject(e.Info)
             Dim bounds As Rectangle = e.Bounds
-            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), bounds)
+            Using b As New SolidBrush(Color.FromArgb(100, 255, 0, 0))
+                e.Cache.FillRectangle(b, bounds)
+            End Using
             bounds.Height -= 1
             bounds.Width -= 1
             e.Cache.DrawRectangle(Pens.Red, bounds)
@@ -524,10 +528,10 @@ Partial Public Class OstaliForm
         Dim footer_2 As String = "[Page # of Pages #]"
         Dim footer_3 As String
         If GetFirma.DatumNaDokumentima Then
-            ' Only the first letter of Prezime is used, so Prezime must not be empty.
-            footer_3 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            ' Only the first letter of Prezime is used.
+            footer_3 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            footer_3 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            footer_3 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         Dim hf As PageHeaderFooter = TryCast(PrintableComponentLink1.PageHeaderFooter, PageHeaderFooter)
