@@ -64,6 +64,7 @@ Partial Public Class OstaliForm
 
         Dim myMsg As String = ""
         classServisiRM.Ostali_RascjepPoProdaji(_Konto, datum, myMsg)
+        SetHourGlass(False)
         If Not String.IsNullOrEmpty(myMsg) Then
             MyNotePad(myMsg)
             Return
@@ -195,6 +196,7 @@ Partial Public Class OstaliForm
             End If
 
         Catch ex As Exception
+            _proxy.Abort()
             WarningMessage("ex:" & ex.Message)
             SetHourGlass(False)
             Return
@@ -231,6 +233,7 @@ Partial Public Class OstaliForm
             End If
 
         Catch ex As Exception
+            _proxy.Abort()
             WarningMessage("ex:" & ex.Message)
             SetHourGlass(False)
             Return
