@@ -339,7 +339,11 @@ Partial Public Class OstaliForm
         If GVZag.FocusedRowHandle = Integer.MinValue Or GVZag.FocusedRowHandle = -2147483646 Then
             Exit Sub
         End If
-        zagId = GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colRMZ_ID)
+        If GVZag.IsGroupRow(GVZag.FocusedRowHandle) Then
+            zagId = GVZag.GetRowCellValue(GVZag.GetDataRowHandleByGroupRowHandle(GVZag.FocusedRowHandle), colRMZ_ID)
+        Else
+            zagId = GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colRMZ_ID)
+        End If
         ClearStavke()
         If pritisnutoJeDugme Then
             GVSta.ClearColumnsFilter()
