@@ -423,8 +423,12 @@ Partial Public Class OstaliForm
         ' after Delete returns.
         classRMZag.Delete(sIDs, odgovor, _vrstaDokumenta)
 
+        Dim zaBrisanje As New System.Collections.Generic.List(Of DataRow)
         For Each X In GVZag.GetSelectedRows
-            dtZag.Rows.Remove(GVZag.GetDataRow(X))
+            zaBrisanje.Add(GVZag.GetDataRow(X))
+        Next
+        For Each dRow As DataRow In zaBrisanje
+            dtZag.Rows.Remove(dRow)
         Next
         GCZag.RefreshDataSource()
 
