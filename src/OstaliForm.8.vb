@@ -75,8 +75,12 @@ Partial Public Class OstaliForm
         classRMSta.Delete(IDStavkeZaBrisanje, 0)
 
         Dim aaaa() As Integer = GVSta.GetSelectedRows()
+        Dim redoviZaBrisanje As New System.Collections.Generic.List(Of DataRow)
         For Each nRowIndex In aaaa
-            dtSta.Rows.Remove(GVSta.GetDataRow(nRowIndex))
+            redoviZaBrisanje.Add(GVSta.GetDataRow(nRowIndex))
+        Next
+        For Each red As DataRow In redoviZaBrisanje
+            dtSta.Rows.Remove(red)
         Next
 
         GCSta.RefreshDataSource()
