@@ -30,8 +30,12 @@ Public Class PLDoprinosiNalogReport
             MsgBox(ex.Message)
             GlobalServiceMessage("PLDoprinosiNalogReport", ex.ToString)
         Finally
-            ' Runs after a failed call too, so the client is closed either way.
-            c.Close()
+            ' Runs after a failed call too, so the client is closed (or aborted when faulted) either way.
+            If c.State = System.ServiceModel.CommunicationState.Faulted Then
+                c.Abort()
+            Else
+                c.Close()
+            End If
         End Try
 
         ' Must come after FiksniResursi, which overwrites Text7.
@@ -62,10 +66,10 @@ Public Class PLDoprinosiNalogReport
 
         Me.txtCopyRight.Text = My.Application.Info.Copyright
         If GetFirma.DatumNaDokumentima Then
-            ' Substring(0, 1) throws when Prezime is empty.
-            Me.txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            ' Only the first letter of Prezime is shown; an empty Prezime gives an empty initial.
+            Me.txtUser.Text = GetUser.Ime & " " & Microsoft.VisualBasic.Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            Me.txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            Me.txtUser.Text = GetUser.Ime & " " & Microsoft.VisualBasic.Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
     End Sub
