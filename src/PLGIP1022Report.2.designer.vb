@@ -581,7 +581,7 @@ Partial Class PLGIP1022Report
         Me.Text19.StylePriority.UseFont = False
         Me.Text19.StylePriority.UsePadding = False
         Me.Text19.StylePriority.UseTextAlignment = False
-        Me.Text19.Text = "1/1 - 32/12"
+        Me.Text19.Text = "1/1 - 31/12"
         Me.Text19.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'Text4
@@ -1331,7 +1331,7 @@ Partial Class PLGIP1022Report
         Me.GroupFooter1.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrLabel18, Me.XrLabel17, Me.XrLabel16, Me.XrLabel15, Me.XrLabel14, Me.XrLabel13, Me.XrLabel12, Me.XrLabel11, Me.XrLabel10, Me.XrLabel9, Me.XrLabel8, Me.XrLabel7, Me.XrLabel6, Me.XrLabel5, Me.XrLabel4, Me.XrLabel3, Me.XrLabel2})
         Me.GroupFooter1.HeightF = 20.0!
         Me.GroupFooter1.Name = "GroupFooter1"
-        Me.GroupFooter1.PageBreak = DevExpress.XtraReports.UI.PageBreak.BeforeBandExceptFirstEntry
+        Me.GroupFooter1.PageBreak = DevExpress.XtraReports.UI.PageBreak.AfterBandExceptLastEntry
         '
         'XrLabel18
         '
