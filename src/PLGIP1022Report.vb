@@ -62,8 +62,12 @@ Partial Class PLGIP1022Report
             GlobalServiceMessage("PLGIP1022Report", ex.ToString)
         Finally
             ' Runs on every path, so the client is closed once the data has been fetched or the
-            ' call has failed.
-            ws.Close()
+            ' call has failed, or aborted if its channel is faulted.
+            If ws.State = System.ServiceModel.CommunicationState.Faulted Then
+                ws.Abort()
+            Else
+                ws.Close()
+            End If
         End Try
 
         ds.Dispose()
