@@ -1489,6 +1489,7 @@ Partial Public Class PLMIP1023Report
         Me.XrLabel76.StylePriority.UseFont = False
         Me.XrLabel76.StylePriority.UsePadding = False
         Me.XrLabel76.StylePriority.UseTextAlignment = False
+        Me.XrLabel76.Summary = New DevExpress.XtraReports.UI.XRSummary With {.FormatString = "{0:n2}", .Running = DevExpress.XtraReports.UI.SummaryRunning.Report}
         Me.XrLabel76.Text = "XrLabel76"
         Me.XrLabel76.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '
@@ -1520,6 +1521,7 @@ Partial Public Class PLMIP1023Report
         Me.XrLabel74.StylePriority.UseFont = False
         Me.XrLabel74.StylePriority.UsePadding = False
         Me.XrLabel74.StylePriority.UseTextAlignment = False
+        Me.XrLabel74.Summary = New DevExpress.XtraReports.UI.XRSummary With {.FormatString = "{0:n2}", .Running = DevExpress.XtraReports.UI.SummaryRunning.Report}
         Me.XrLabel74.Text = "XrLabel74"
         Me.XrLabel74.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '
@@ -1553,6 +1555,7 @@ Partial Public Class PLMIP1023Report
         Me.XrLabel72.StylePriority.UseFont = False
         Me.XrLabel72.StylePriority.UsePadding = False
         Me.XrLabel72.StylePriority.UseTextAlignment = False
+        Me.XrLabel72.Summary = New DevExpress.XtraReports.UI.XRSummary With {.FormatString = "{0:n2}", .Running = DevExpress.XtraReports.UI.SummaryRunning.Report}
         Me.XrLabel72.Text = "XrLabel72"
         Me.XrLabel72.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '
