@@ -84,10 +84,15 @@ Partial Public Class PLMIP1023Report
 
         Catch ex As Exception
             GlobalServiceMessage("PLMIP1023Report", ex.ToString)
+            Exit Sub
         Finally
-            ' Finally also runs on the Exit Sub above, so the client is closed on every path out
-            ' of the Try.
-            svrPlate.Close()
+            ' Finally also runs on each Exit Sub above, so the client is closed, or aborted when
+            ' faulted, on every path out of the Try.
+            If svrPlate.State = System.ServiceModel.CommunicationState.Faulted Then
+                svrPlate.Abort()
+            Else
+                svrPlate.Close()
+            End If
         End Try
 
         txtNaziv.Text = GetFirma.FirmaIme
