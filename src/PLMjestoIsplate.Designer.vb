@@ -503,7 +503,7 @@ Partial Class PLMjestoIsplate
     Me.GroupFooter1.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.txtOvlasteniLice, Me.XrLine1})
     Me.GroupFooter1.HeightF = 59.93751!
     Me.GroupFooter1.Name = "GroupFooter1"
-    Me.GroupFooter1.PageBreak = DevExpress.XtraReports.UI.PageBreak.BeforeBandExceptFirstEntry
+    Me.GroupFooter1.PageBreak = DevExpress.XtraReports.UI.PageBreak.AfterBandExceptLastEntry
     '
     'txtOvlasteniLice
     '
@@ -559,7 +559,7 @@ Partial Class PLMjestoIsplate
     Me.XrLabel4.StylePriority.UseFont = False
     Me.XrLabel4.StylePriority.UseTextAlignment = False
     xrSummary6.FormatString = "{0:n2}"
-    xrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+    xrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
     Me.XrLabel4.Summary = xrSummary6
     Me.XrLabel4.Text = "XrLabel4"
     Me.XrLabel4.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -578,7 +578,7 @@ Partial Class PLMjestoIsplate
     Me.XrLabel5.StylePriority.UseFont = False
     Me.XrLabel5.StylePriority.UseTextAlignment = False
     xrSummary7.FormatString = "{0:n2}"
-    xrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+    xrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
     Me.XrLabel5.Summary = xrSummary7
     Me.XrLabel5.Text = "XrLabel5"
     Me.XrLabel5.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -597,7 +597,7 @@ Partial Class PLMjestoIsplate
     Me.XrLabel6.StylePriority.UseFont = False
     Me.XrLabel6.StylePriority.UseTextAlignment = False
     xrSummary8.FormatString = "{0:n2}"
-    xrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+    xrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
     Me.XrLabel6.Summary = xrSummary8
     Me.XrLabel6.Text = "XrLabel6"
     Me.XrLabel6.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -617,7 +617,7 @@ Partial Class PLMjestoIsplate
     Me.XrLabel7.StylePriority.UseFont = False
     Me.XrLabel7.StylePriority.UseTextAlignment = False
     xrSummary9.FormatString = "{0:n2}"
-    xrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+    xrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
     Me.XrLabel7.Summary = xrSummary9
     Me.XrLabel7.Text = "XrLabel7"
     Me.XrLabel7.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
