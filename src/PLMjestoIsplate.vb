@@ -36,9 +36,11 @@ Public Class PLMjestoIsplate
         End If
 
       Catch ex As System.Net.WebException
+        objService.Abort()
         GlobalWebServiceMessage()
         Exit Sub
       Catch ex As Exception
+        objService.Abort()
         GlobalServiceMessage("PLMjestoIsplate", ex.ToString)
         Exit Sub
       End Try
@@ -91,9 +93,11 @@ Public Class PLMjestoIsplate
         End If
 
       Catch ex As System.Net.WebException
+        objService.Abort()
         GlobalWebServiceMessage()
         Exit Sub
       Catch ex As Exception
+        objService.Abort()
         GlobalServiceMessage("PLDodaci", ex.ToString)
         Exit Sub
       End Try
@@ -155,9 +159,11 @@ Public Class PLMjestoIsplate
         End If
 
       Catch ex As System.Net.WebException
+        objService.Abort()
         GlobalWebServiceMessage()
         Exit Sub
       Catch ex As Exception
+        objService.Abort()
         GlobalServiceMessage("Obustave", ex.ToString)
         Exit Sub
       End Try
@@ -198,10 +204,10 @@ Public Class PLMjestoIsplate
     txtCopyRight.Text = My.Application.Info.Copyright
 
     If GetFirma.DatumNaDokumentima = True Then
-      ' Prezime must be non-empty, or Substring(0, 1) throws.
-      txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & CStr(Now)
+      ' An empty Prezime gives an empty initial.
+      txtUser.Text = GetUser.Ime & " " & Microsoft.VisualBasic.Strings.Left(GetUser.Prezime, 1) & ". " & CStr(Now)
     Else
-      txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+      txtUser.Text = GetUser.Ime & " " & Microsoft.VisualBasic.Strings.Left(GetUser.Prezime, 1) & ". "
     End If
   End Sub
 
