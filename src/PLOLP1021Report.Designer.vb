@@ -1268,7 +1268,7 @@ Partial Class PLOLP1021Report
         Me.Text19.StylePriority.UseFont = False
         Me.Text19.StylePriority.UsePadding = False
         Me.Text19.StylePriority.UseTextAlignment = False
-        Me.Text19.Text = "1/1 - 32/12"
+        Me.Text19.Text = "1/1 - 31/12"
         Me.Text19.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'Text3
