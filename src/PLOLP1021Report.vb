@@ -58,7 +58,11 @@ Public Class PLOLP1021Report
         Catch ex As Exception
             GlobalServiceMessage("PLOLP1021Report", ex.ToString)
         Finally
-            BL.Close()
+            If BL.State = System.ServiceModel.CommunicationState.Faulted Then
+                BL.Abort()
+            Else
+                BL.Close()
+            End If
         End Try
 
         ds.Dispose()
