@@ -75,7 +75,7 @@ Partial Class PLObustave
         Me.XrLabel3.StylePriority.UseBorders = False
         Me.XrLabel3.StylePriority.UseTextAlignment = False
         XrSummary1.FormatString = "{0}"
-        XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RunningSum
+        XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
         XrSummary1.IgnoreNullValues = True
         XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel3.Summary = XrSummary1
@@ -394,7 +394,7 @@ Partial Class PLObustave
         Me.GroupFooter1.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.txtOvlasteniLice, Me.XrLine1})
         Me.GroupFooter1.HeightF = 59.93751!
         Me.GroupFooter1.Name = "GroupFooter1"
-        Me.GroupFooter1.PageBreak = DevExpress.XtraReports.UI.PageBreak.BeforeBandExceptFirstEntry
+        Me.GroupFooter1.PageBreak = DevExpress.XtraReports.UI.PageBreak.AfterBandExceptLastEntry
         '
         'txtOvlasteniLice
         '
