@@ -37,9 +37,11 @@ Public Class PLObustave
                 Exit Sub
             End If
         Catch exWeb As System.Net.WebException
+            ws.Abort()
             GlobalWebServiceMessage()
             Exit Sub
         Catch ex As Exception
+            ws.Abort()
             GlobalServiceMessage("PLObustave", ex.ToString)
             Exit Sub
         End Try
@@ -90,9 +92,9 @@ Public Class PLObustave
         txtCopyRight.Text = My.Application.Info.Copyright
 
         If GetFirma().DatumNaDokumentima Then
-            txtUser.Text = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". " & CStr(Now)
+            txtUser.Text = GetUser().Ime & " " & Microsoft.VisualBasic.Strings.Left(GetUser().Prezime, 1) & ". " & CStr(Now)
         Else
-            txtUser.Text = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". "
+            txtUser.Text = GetUser().Ime & " " & Microsoft.VisualBasic.Strings.Left(GetUser().Prezime, 1) & ". "
         End If
     End Sub
 
