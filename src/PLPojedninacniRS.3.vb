@@ -54,8 +54,12 @@ Partial Public Class PLPojedninacniRS
         Finally
 
             ' This runs on every exit from the Try, including both Exit Sub paths, so the client
-            ' is always closed.
-            ws.Close()
+            ' is always closed, or aborted when faulted.
+            If ws.State = System.ServiceModel.CommunicationState.Faulted Then
+                ws.Abort()
+            Else
+                ws.Close()
+            End If
 
         End Try
 
