@@ -9,12 +9,12 @@ Partial Public Class PLPojedninacniRS
     Private Sub FixedResursi()
         txtCopyRight.Text = My.Application.Info.Copyright
         If modMain.GetFirma.DatumNaDokumentima Then
-            ' An empty surname makes Substring throw; Now is written in the current culture's date
+            ' An empty surname gives an empty initial; Now is written in the current culture's date
             ' and time format.
-            txtUser.Text = modMain.GetUser.Ime & " " & modMain.GetUser.Prezime.Substring(0, 1) & ". " & Now
+            txtUser.Text = modMain.GetUser.Ime & " " & Microsoft.VisualBasic.Strings.Left(modMain.GetUser.Prezime, 1) & ". " & Now
 
         Else
-            txtUser.Text = modMain.GetUser.Ime & " " & modMain.GetUser.Prezime.Substring(0, 1) & ". "
+            txtUser.Text = modMain.GetUser.Ime & " " & Microsoft.VisualBasic.Strings.Left(modMain.GetUser.Prezime, 1) & ". "
         End If
     End Sub
 
