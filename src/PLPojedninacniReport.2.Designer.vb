@@ -910,7 +910,7 @@ Partial Class PLPojedninacniReport
         Me.GroupFooter1.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.lblDoprinosiF, Me.XrLabel3, Me.XrLabel51, Me.XrLabel46, Me.XrLabel45, Me.lblPorezIznos, Me.lblLicniOdbitakIznos, Me.XrLabel43, Me.lblBrutoII, Me.lblDodatniPIO, Me.XrLabel35, Me.lblCash, Me.XrLabel34, Me.lblObuastave, Me.XrLabel33, Me.lblDodaci, Me.XrLabel32, Me.lblNeto, Me.XrLabel31, Me.lblLicniKoef, Me.XrLabel30, Me.lblNetoSaPorezom, Me.XrLabel29, Me.lblBruto, Me.XrLabel28, Me.lblDoprinosiR, Me.XrLabel27, Me.lblDJER, Me.XrLabel26, Me.lblNEZR, Me.XrLabel25, Me.lblZDRR, Me.XrLabel22, Me.XrLabel24, Me.lblPIOR})
         Me.GroupFooter1.HeightF = 177.9168!
         Me.GroupFooter1.Name = "GroupFooter1"
-        Me.GroupFooter1.PageBreak = DevExpress.XtraReports.UI.PageBreak.BeforeBandExceptFirstEntry
+        Me.GroupFooter1.PageBreak = DevExpress.XtraReports.UI.PageBreak.AfterBandExceptLastEntry
         '
         'lblDoprinosiF
         '
