@@ -56,9 +56,13 @@ Partial Public Class PLPojedninacniReport
 			GlobalServiceMessage("PLPojedinacniReport", ex.ToString)
 			Return
 		Finally
-			' Runs on both early returns and on success, so the client is always closed before the
-			' tables are used.
-			solreRel.Close()
+			' Runs on both early returns and on success, so the client is always closed, or aborted
+			' when faulted, before the tables are used.
+			If solreRel.State = CommunicationState.Faulted Then
+				solreRel.Abort()
+			Else
+				solreRel.Close()
+			End If
 		End Try
 
 		' The service result may lack DOPRINOSIF. The column is added here so the per-row
@@ -189,9 +193,9 @@ Partial Public Class PLPojedninacniReport
 
 		If GetFirma.DatumNaDokumentima Then
 			' Shows the first name and surname initial, for example "Ana M. " followed by Now.
-			Me.txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+			Me.txtUser.Text = GetUser.Ime & " " & Microsoft.VisualBasic.Strings.Left(GetUser.Prezime, 1) & ". " & Now
 		Else
-			Me.txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+			Me.txtUser.Text = GetUser.Ime & " " & Microsoft.VisualBasic.Strings.Left(GetUser.Prezime, 1) & ". "
 		End If
 
 	End Sub
