@@ -64,9 +64,11 @@ Partial Public Class PLRAD1Report
             CPS.Close()
             If erm <> "" Then MyNotePad(erm)
         Catch ex As System.Net.WebException
+            CPS.Abort()
             GlobalWebServiceMessage()
             Return
         Catch ex As Exception
+            CPS.Abort()
             GlobalServiceMessage("PLRAD1Report", ex.ToString)
             Return
         End Try
