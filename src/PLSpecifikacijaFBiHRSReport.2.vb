@@ -69,6 +69,7 @@ Partial Public Class PLSpecifikacijaFBiHRSReport
             lblUkupnoDoprinosi.Text = FormatNumber(0, 2)
             lblZDRTotalFBiH.Text = FormatNumber(0, 2)
             lblNEZTotalFBiH.Text = FormatNumber(0, 2)
+            lblUkupnoDoprinosiFBIH.Text = FormatNumber(0, 2)
         End If
     End Sub
 
