@@ -43,8 +43,13 @@ Partial Public Class PLSpecifikacijaFBiHRSReport
             ' The exception is logged and not rethrown, so the caller still gets a report object.
             GlobalServiceMessage("PLSpecifikacijaFbihRSReport", ex.ToString)
         Finally
-            ' The client is closed on every path, whether the load succeeded or failed.
-            cp.Close()
+            ' The client is released on every path, whether the load succeeded or failed. A faulted
+            ' channel is aborted, since Close would throw on it.
+            If cp.State = System.ServiceModel.CommunicationState.Faulted Then
+                cp.Abort()
+            Else
+                cp.Close()
+            End If
         End Try
 
     End Sub
