@@ -82,6 +82,7 @@ Partial Public Class PLSpecifikacijaFBiHReport
             FiksniResursi(MJESEC, GODINA)
         Catch ex As Exception
 
+            svc.Abort()
             GlobalServiceMessage("PLSpecifikacijaFBihReport", ex.ToString)
 
         End Try
@@ -99,7 +100,7 @@ Partial Public Class PLSpecifikacijaFBiHReport
 
             lblDIO3.Text = lblDIO3.Text.Replace("isplatioca", "isplatitelja")
             lblPIORText.Text = lblPIORText.Text.Replace("penzijsko", "mirovinsko")
-            lblPIORText.Text = lblPIORText.Text.Replace("penzijsko", "mirovinsko")
+            lblPIOFText.Text = lblPIOFText.Text.Replace("penzijsko", "mirovinsko")
             XrLabel78.Text = XrLabel78.Text.Replace("penzijsko", "mirovinsko")
             lblPIOUkupnoText.Text = lblPIOUkupnoText.Text.Replace("penzijsko", "mirovinsko")
             lblDIO5.Text = lblDIO5.Text.Replace("isplatioca", "isplatitelja")
