@@ -42,6 +42,7 @@ Public Class PLSpecifikacijaRSReport
                 PlateService.Close()
             Catch ex As Exception
                 GreskaString = ex.Message
+                PlateService.Abort()
             End Try
         End If
         If ENTITET = 0 Then
@@ -150,7 +151,7 @@ Public Class PLSpecifikacijaRSReport
         End If
         ' Clearing first leaves RS_DL1 as the only table the report can bind to.
         PlateDataSet1.Tables.Clear()
-        PlateDataSet1.Tables.Add(DT2)
+        If DT2 IsNot Nothing Then PlateDataSet1.Tables.Add(DT2)
         FixedResursi()
         ' Any service or exception message replaces the heading text.
         If GreskaString <> "" Then txtTitle.Text = GreskaString
@@ -159,9 +160,9 @@ Public Class PLSpecifikacijaRSReport
         txtCopyRight.Text = My.Application.Info.Copyright
         ' The current time is added only when the firm setting asks for dates on documents.
         If GetFirma().DatumNaDokumentima = True Then
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            txtUser.Text = GetUser.Ime & " " & Microsoft.VisualBasic.Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            txtUser.Text = GetUser.Ime & " " & Microsoft.VisualBasic.Strings.Left(GetUser.Prezime, 1) & ". "
         End If
     End Sub
 End Class
