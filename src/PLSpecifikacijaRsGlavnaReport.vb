@@ -52,6 +52,7 @@ Partial Public Class PLSpecifikacijaRSGlavnaReport
             plateClient.Close()
         Catch ex As Exception
             strError = ex.Message
+            plateClient.Abort()
         End Try
 
         ' Entity 0 uses the company's own details and shows the ZO and ZN columns of RS_DL1 under
