@@ -35,12 +35,14 @@ Partial Public Class PLSpecifikacijaVlasnikReport
 
             End If
 
-            ' The report binds to exactly one table: old tables are cleared and a copy is added,
-            ' because ds is disposed right after.
+            ' The report binds to at most one table: old tables are cleared and a copy is added when
+            ' the service returned one, because ds is disposed right after.
             PlateDataSet1.Tables.Clear()
-            PlateDataSet1.Tables.Add(ds.Tables(0).Copy)
+            If Not ds Is Nothing AndAlso ds.Tables.Count > 0 Then
+                PlateDataSet1.Tables.Add(ds.Tables(0).Copy)
+            End If
 
-            ds.Dispose()
+            If Not ds Is Nothing Then ds.Dispose()
 
             'Resursi koji ne ovise o SQL-u
             FiksniResursi(MJESEC, GODINA)
@@ -98,9 +100,17 @@ Partial Public Class PLSpecifikacijaVlasnikReport
             GlobalServiceMessage("PLSpecifikacijaVlasnikReport", ex.ToString)
 
         Finally
-            ' This runs in Finally so the service client is closed on the error and exception
-            ' paths too.
-            SolreRelService.Close()
+            ' This runs in Finally so the service client is closed, or aborted when it cannot be
+            ' closed, on the error and exception paths too.
+            Try
+                If SolreRelService.State = System.ServiceModel.CommunicationState.Faulted Then
+                    SolreRelService.Abort()
+                Else
+                    SolreRelService.Close()
+                End If
+            Catch
+                SolreRelService.Abort()
+            End Try
 
         End Try
     End Sub
