@@ -46,9 +46,14 @@ Public Class PLZbriniReport
 
         Catch ex As Exception
             errorText = ex.Message
+            WarningMessage(errorText)
         Finally
-            ' This runs in Finally, so the client is closed even when the call throws.
-            BL.Close()
+            ' This runs in Finally, so the client is closed or aborted even when the call throws.
+            If BL.State = CommunicationState.Faulted Then
+                BL.Abort()
+            Else
+                BL.Close()
+            End If
         End Try
 
         If ReportName = "ZbirnaKesa" Then
@@ -134,8 +139,10 @@ Public Class PLZbriniReport
         ' second ZbirnaKesa_Sub.
         PlateDataSet1.Tables.Clear()
         ' Copy is needed because a DataTable can belong to only one DataSet.
-        PlateDataSet1.Tables.Add(DS.Tables(0).Copy)
-        PlateDataSet1.Tables.Add(DS.Tables(1).Copy)
+        If DS.Tables.Count >= 2 Then
+            PlateDataSet1.Tables.Add(DS.Tables(0).Copy)
+            PlateDataSet1.Tables.Add(DS.Tables(1).Copy)
+        End If
 
     End Sub
 
@@ -145,10 +152,9 @@ Public Class PLZbriniReport
         txtCopyRight.Text = My.Application.Info.Copyright
 
         If modMain.GetFirma.DatumNaDokumentima Then
-            ' Prezime must be non-empty, since Substring(0, 1) throws on an empty string.
-            txtUser.Text = modMain.GetUser.Ime & " " & modMain.GetUser.Prezime.Substring(0, 1) & ". " & Now
+            txtUser.Text = modMain.GetUser.Ime & " " & Microsoft.VisualBasic.Left(modMain.GetUser.Prezime, 1) & ". " & Now
         Else
-            txtUser.Text = modMain.GetUser.Ime & " " & modMain.GetUser.Prezime.Substring(0, 1) & ". "
+            txtUser.Text = modMain.GetUser.Ime & " " & Microsoft.VisualBasic.Left(modMain.GetUser.Prezime, 1) & ". "
         End If
 
     End Sub
