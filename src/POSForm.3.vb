@@ -266,13 +266,13 @@ Partial Public Class POSForm
     Private Sub PotrosackaKarticaCallback(ByVal novaKartica As String)
 
         ' The "user" prefix is matched case-insensitively and marks a user code rather than a
-        ' card. Substring(5) drops the prefix and one more character, so input shorter than five
-        ' characters throws. myKontakt is not touched on this path.
+        ' card. Substring(5) drops the prefix and one more character; input shorter than five
+        ' characters gives an empty code. myKontakt is not touched on this path.
         If novaKartica.ToLower.StartsWith("user") Then
             '. . . sifra korisnika
             btnLyonessReminder.Text = "TabCO Korisnik"
 
-            lyonessCardIDpolje = novaKartica.Substring(5)
+            lyonessCardIDpolje = If(novaKartica.Length > 5, novaKartica.Substring(5), "")
 
             btnLyonessReminder.Appearance.BackColor = Color.Yellow
 
