@@ -183,6 +183,12 @@ Public Class POSPumpaNaknadno
         ' Each call binds a new table, so rows from earlier calls are dropped.
         GCC.DataSource = DT
     End Sub
+    Private Sub POSPumpaNaknadno_FormClosed(sender As Object, e As EventArgs) Handles Me.FormClosed
+        If Fsw IsNot Nothing Then
+            Fsw.EnableRaisingEvents = False
+            Fsw.Dispose()
+        End If
+    End Sub
     Private Sub btnIzlaz_Click(sender As Object, e As EventArgs) Handles btnIzlaz.Click
         Sviraj("OTKAZ")
         Me.Close()
@@ -244,11 +250,16 @@ Public Class POSPumpaNaknadno
         Loop While DateTime.Now <= t
         Dim fajlSader As String = ""
 
-        Dim sr As New StreamReader(e.FullPath, True)
-        Do
-        Loop While fajlSader = sr.ReadLine() AndAlso Not sr.EndOfStream
-        sr.Close()
-        fajlSader = File.ReadAllText(e.FullPath)
+        Try
+            Using sr As New StreamReader(e.FullPath, True)
+                Do
+                Loop While fajlSader = sr.ReadLine() AndAlso Not sr.EndOfStream
+                sr.Close()
+            End Using
+            fajlSader = File.ReadAllText(e.FullPath)
+        Catch ex As IOException
+            Exit Sub
+        End Try
 
         ' Watcher events arrive off the UI thread, so the label is updated through Invoke.
         If LabelControl1.InvokeRequired Then
