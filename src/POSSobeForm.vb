@@ -59,6 +59,8 @@ Public Class POSSobeForm
         Catch ex As Exception
             WarningMessage(ex.ToString)
             Exit Sub
+        Finally
+            If wbService.State <> System.ServiceModel.CommunicationState.Closed Then wbService.Abort()
         End Try
 
         GControl.DataSource = ds.Tables(0)
