@@ -81,6 +81,7 @@ Public Class POSUplateForm
             End If
 
         Catch ex As Exception
+            myService.Abort()
             WarningMessage(ex.Message)
             Exit Sub
         End Try
@@ -196,6 +197,7 @@ Public Class POSUplateForm
             GControl.DataSource = ds.Tables(0)
 
         Catch ex As Exception
+            myService.Abort()
             WarningMessage(ex.Message)
             Exit Sub
         End Try
@@ -293,6 +295,7 @@ Public Class POSUplateForm
             End If
 
         Catch ex As Exception
+            myService.Abort()
             WarningMessage(ex.Message)
             Exit Sub
         End Try
