@@ -71,9 +71,7 @@ Public Class PartnerInfoForm
 
         If wSVC.State = CommunicationState.Faulted Then
             myErr = "Greška u komunikaciji!"
-        End If
-
-        If e.Error IsNot Nothing Then
+        ElseIf e.Error IsNot Nothing Then
             myErr = e.Error.ToString
         Else
             myErr = e.Result.ToString
@@ -104,6 +102,12 @@ Public Class PartnerInfoForm
         End If
 
         lblTip.Text = myErr
+
+    End Sub
+
+    Private Sub PartnerInfoForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+
+        wSVC.Abort()
 
     End Sub
 
