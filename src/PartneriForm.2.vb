@@ -67,7 +67,7 @@ Partial Public Class PartneriForm
 
                     Dim myXmlFile As String = SaveFD.FileName
 
-                    ThreadPool.QueueUserWorkItem(AddressOf classPartneri.QueuePartneri, 1)
+                    classPartneri.QueuePartneri(1)
 
                     ' Writing the schema with the rows lets ReadXml in options 8 and 9 rebuild the
                     ' same columns and types.
@@ -92,7 +92,14 @@ Partial Public Class PartneriForm
 
                     SetHourGlass(True)
 
-                    myDS.ReadXml(myPartneriFile)
+                    Try
+                        myDS.ReadXml(myPartneriFile)
+                    Catch ex As Exception
+                        SetHourGlass(False)
+                        myDS.Dispose()
+                        WarningMessage(ex.Message)
+                        Exit Select
+                    End Try
 
                     Dim CDM As New CloudDocumentManagerClient
 
@@ -118,6 +125,8 @@ Partial Public Class PartneriForm
 
                     Catch ex As Exception
 
+                        CDM.Abort()
+                        myResult = ex.ToString()
                         WarningMessage(ex.Message)
 
                     Finally
@@ -130,7 +139,7 @@ Partial Public Class PartneriForm
 
                     SetHourGlass(False)
 
-                    OKMessage(LR(956, -1))
+                    If String.IsNullOrEmpty(myResult) Then OKMessage(LR(956, -1))
 
                 End If
 
@@ -147,7 +156,14 @@ Partial Public Class PartneriForm
 
                     SetHourGlass(True)
 
-                    myDS.ReadXml(myPartneriFile)
+                    Try
+                        myDS.ReadXml(myPartneriFile)
+                    Catch ex As Exception
+                        SetHourGlass(False)
+                        myDS.Dispose()
+                        WarningMessage(ex.Message)
+                        Exit Select
+                    End Try
 
                     Dim CDM As New CloudDocumentManagerClient
 
@@ -173,6 +189,8 @@ Partial Public Class PartneriForm
 
                     Catch ex As Exception
 
+                        CDM.Abort()
+                        myResult = ex.ToString()
                         WarningMessage(ex.Message)
 
                     Finally
@@ -183,7 +201,7 @@ Partial Public Class PartneriForm
 
                     SetHourGlass(False)
 
-                    OKMessage(LR(956, -1))
+                    If String.IsNullOrEmpty(myResult) Then OKMessage(LR(956, -1))
 
                 End If
 
@@ -346,7 +364,7 @@ Partial Public Class PartneriForm
 		' Columns hidden in the grid (VisibleIndex below zero) are dropped, so the file holds only
 		' the columns the user sees.
 		For myCntr = 0 To GView.Columns.Count - 1
-			If GView.Columns(myCntr).VisibleIndex < 0 Then
+			If GView.Columns(myCntr).VisibleIndex < 0 AndAlso myDT.Columns.Contains(GView.Columns(myCntr).FieldName) Then
 				myDT.Columns.Remove(GView.Columns(myCntr).FieldName)
 			End If
 		Next
