@@ -93,7 +93,7 @@ Partial Public Class PartneriForm
                             ' example, "300" becomes "254". This branch does not call
                             ' AcceptChanges, so these rows stay marked as modified, unlike the
                             ' rows filled in a newly added column.
-                            If DT.Rows(i)("P_TIP") <> "254" AndAlso DT.Rows(i)("P_TIP") <> "255" AndAlso DT.Rows(i)("P_TIP") <> "256" Then
+                            If NullToPrazno(DT.Rows(i)("P_TIP")) <> "254" AndAlso NullToPrazno(DT.Rows(i)("P_TIP")) <> "255" AndAlso NullToPrazno(DT.Rows(i)("P_TIP")) <> "256" Then
                                 DT.Rows(i)("P_TIP") = "254"
                             End If
                         Next
@@ -344,6 +344,12 @@ Partial Public Class PartneriForm
                     SetHourGlass(False)
                     GlobalServiceMessage("ExcellCallBack_Partneri_ImportExcel_Novi", ex.ToString)
                     Exit Sub
+                Finally
+                    Try
+                        WS_CloudSifrarnici2.Close()
+                    Catch
+                        WS_CloudSifrarnici2.Abort()
+                    End Try
                 End Try
 
 
@@ -499,10 +505,10 @@ Partial Public Class PartneriForm
 
         u = New classUserSettings(GetUser.UserID, Me.Name.ToString)
         u.SettingName = "Location"
-        ' Location.Y is saved exactly as it is. LoadUserSettings adds the ribbon height back when
-        ' the form is not standalone.
+        ' Location.Y is saved without the ribbon height when the form is not standalone.
+        ' LoadUserSettings adds the ribbon height back in that case.
         u.Value1 = Me.Location.X
-        u.Value2 = Me.Location.Y
+        u.Value2 = If(VrstaPoziva = VrstaPozivaEnum.Standalone, Me.Location.Y, Me.Location.Y - fmain.RibonAplikacije.Height)
 
         GetUser.UserSettings.Save(u, GetUser.UserID & "|" & Me.Name.ToString & "|Location")
 
