@@ -305,29 +305,28 @@ Partial Public Class PartneriForm
 
         Dim cpu As New classPartneri(Me, 0)
 
-        ' The worker thread gets this same DataRow object, so every column must be filled before
-        ' Start. The cache add and grid refresh below run on the UI thread without waiting for the
-        ' save.
-        snimiThread = New Thread(Sub() cpu.SnimiAsync(isNew, nRow))
-        snimiThread.Name = "SnimiPartner"
-        snimiThread.IsBackground = True
-        snimiThread.Start()
-
+        ' The worker thread gets this same DataRow object, so every column must be filled and the
+        ' cache add or AcceptChanges below must be done before Start. The window does not wait
+        ' for the save.
         If isNew Then
-            ' LocateByValue uses the trimmed code, but the key was also uppercased. A lowercase
-            ' code may not be found, and the focused row handle then stays invalid.
+            ' LocateByValue uses the trimmed and uppercased code, the same as the stored key.
             classPartneri.cachePartneri.Rows.Add(nRow)
             GCC.RefreshDataSource()
             If trenutniPogled = "GView" Then
-                myRowIndex = GView.LocateByValue(0, colP_SIFRA, txtSifra.Text.Trim)
+                myRowIndex = GView.LocateByValue(0, colP_SIFRA, txtSifra.Text.Trim.ToUpper)
                 GView.FocusedRowHandle = myRowIndex
             Else
-                myRowIndex = CardView.LocateByValue(0, crdP_SIFRA, txtSifra.Text.Trim)
+                myRowIndex = CardView.LocateByValue(0, crdP_SIFRA, txtSifra.Text.Trim.ToUpper)
                 CardView.FocusedRowHandle = myRowIndex
             End If
         Else
             nRow.AcceptChanges()
         End If
+
+        snimiThread = New Thread(Sub() cpu.SnimiAsync(isNew, nRow))
+        snimiThread.Name = "SnimiPartner"
+        snimiThread.IsBackground = True
+        snimiThread.Start()
 
         ' The window is unlocked as soon as the save is handed off, before the result is known.
         SetHourGlass(False)
