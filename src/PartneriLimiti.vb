@@ -89,13 +89,13 @@ Public Class PartneriLimiti
     Dim _TextPodnaslova As String = ""
     Dim _Power As String = My.Application.Info.Copyright
     Dim _StranaXOdY As String = "[Page # of Pages #]"
-    ' An empty surname makes Substring throw.
-    Dim _KorisnikPrintDateAndTime As String = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". "
+    ' Strings.Left returns an empty string for an empty surname.
+    Dim _KorisnikPrintDateAndTime As String = GetUser().Ime & " " & Microsoft.VisualBasic.Strings.Left(GetUser().Prezime, 1) & ". "
 
     If GetFirma.DatumNaDokumentima = True Then
-      _KorisnikPrintDateAndTime = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". " & Now
+      _KorisnikPrintDateAndTime = GetUser().Ime & " " & Microsoft.VisualBasic.Strings.Left(GetUser().Prezime, 1) & ". " & Now
     Else
-      _KorisnikPrintDateAndTime = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". "
+      _KorisnikPrintDateAndTime = GetUser().Ime & " " & Microsoft.VisualBasic.Strings.Left(GetUser().Prezime, 1) & ". "
     End If
 
     Dim headerFooter = TryCast(PrintableComponentLink1.PageHeaderFooter, DevExpress.XtraPrinting.PageHeaderFooter)
