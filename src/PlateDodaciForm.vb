@@ -23,6 +23,7 @@ Public Class PlateDodaciForm
 
         RESURSI()
         PopulateGrid()
+        ButtonsEnabled()
     End Sub
 
 
@@ -260,6 +261,8 @@ Public Class PlateDodaciForm
 
         Dim focusedRow As Integer = GView.FocusedRowHandle
 
+        If focusedRow < 0 Then Exit Sub
+
         Dim mojID As Integer = GView.GetRowCellValue(focusedRow, colPLD_ID)
 
         ShowYesNo(LR(2362) + " " & GView.GetRowCellValue(focusedRow, colPLD_NAZIV), "", "lorneTra EDI", False)
@@ -301,13 +304,13 @@ Public Class PlateDodaciForm
 
         If String.IsNullOrWhiteSpace(txtKontoO.Text) Then
             WarningMessage(LR(176) + vbNewLine + " " + lblKontoO.Text + vbNewLine + LR(352))
-            txtNaziv.Focus()
+            txtKontoO.Focus()
             Return
         End If
 
         If String.IsNullOrWhiteSpace(txtKontoT.Text) Then
             WarningMessage(LR(176) + vbNewLine + " " + lblKontoT.Text + vbNewLine + LR(352))
-            txtNaziv.Focus()
+            txtKontoT.Focus()
             Return
         End If
 
@@ -328,10 +331,11 @@ Public Class PlateDodaciForm
         dr("PLD_KONTOT") = txtKontoT.Text
         dr("PLD_VEZA") = txtVeza.Text
 
-        myID = classPlateDodaci.SnimiSifrarnik(dr, isNew)
+        Dim noviID As Integer = classPlateDodaci.SnimiSifrarnik(dr, isNew)
 
         ' -1 means the save failed. The editor stays open and the grid is left as it was.
-        If myID <> -1 Then
+        If noviID <> -1 Then
+            myID = noviID
             Dim rowHandle As Integer
 
             If isNew Then
@@ -348,6 +352,7 @@ Public Class PlateDodaciForm
             Sviraj("STAVKA")
 
             LockBasicWindow(False)
+            ButtonsEnabled()
         End If
     End Sub
 
@@ -358,14 +363,14 @@ Public Class PlateDodaciForm
         ' DevExpress replaces this placeholder with the page number and page count when the
         ' document is printed.
         Dim pageByeLine As String = "[Page # of Pages #]"
-        Dim dateByeLine As String = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". "
+        Dim dateByeLine As String = GetUser.Ime + " " + Microsoft.VisualBasic.Left(GetUser.Prezime, 1) + ". "
 
         ' The print time is added to the user line only when the company has dates on documents
         ' enabled.
         If GetFirma.DatumNaDokumentima = True Then
-            dateByeLine = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". " + Now
+            dateByeLine = GetUser.Ime + " " + Microsoft.VisualBasic.Left(GetUser.Prezime, 1) + ". " + Now
         Else
-            dateByeLine = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". "
+            dateByeLine = GetUser.Ime + " " + Microsoft.VisualBasic.Left(GetUser.Prezime, 1) + ". "
         End If
 
         ' Get its page Header/Footer.
@@ -451,6 +456,7 @@ Public Class PlateDodaciForm
                 lbnKontoO.Text = ""
             End If
             frm.Close()
+            frm.Dispose()
         End If
 
         cKonto.Dispose()
@@ -486,6 +492,7 @@ Public Class PlateDodaciForm
                 lbnKontoT.Text = ""
             End If
             frm.Close()
+            frm.Dispose()
         End If
 
         cKonto.Dispose()
