@@ -107,6 +107,7 @@ Public Class PlateEvidencijaForm
                 Exit Sub
             End If
         Catch ex As Exception
+            clPlateClnt.Abort()
             GlobalServiceMessage("PlateEvidencijaForm_PopulateGridPeriod", ex.ToString)
             Exit Sub
         End Try
@@ -129,6 +130,7 @@ Public Class PlateEvidencijaForm
                 Exit Sub
             End If
         Catch ex As Exception
+            clPlateClnt.Abort()
             GlobalServiceMessage("PlateEvidencijaForm_PopulateGridOdjel", ex.Message)
             Exit Sub
         End Try
@@ -151,6 +153,7 @@ Public Class PlateEvidencijaForm
                 Exit Sub
             End If
         Catch ex As Exception
+            clPlateClnt.Abort()
             GlobalServiceMessage("PlateEvidencijaForm_PopulateGridZaposleni", ex.Message)
             Exit Sub
         End Try
@@ -187,6 +190,7 @@ Public Class PlateEvidencijaForm
                 Exit Sub
             End If
         Catch ex As Exception
+            clPlateClnt.Abort()
             GlobalServiceMessage("PlateEvidencijaForm_PopulateGRID", ex.Message)
             Exit Sub
         End Try
@@ -339,6 +343,7 @@ Public Class PlateEvidencijaForm
                         Exit Sub
                     End If
                 Catch ex As Exception
+                    clPlateClnt.Abort()
                     GlobalServiceMessage("PlateEvidencijaForm_DopuniSate", ex.Message)
                     Exit Sub
                 End Try
@@ -376,6 +381,7 @@ Public Class PlateEvidencijaForm
                         Exit Sub
                     End If
                 Catch ex As Exception
+                    clPlateClnt.Abort()
                     GlobalServiceMessage("PlateEvidencijaForm_DopuniSate", ex.Message)
                     Exit Sub
                 End Try
@@ -424,6 +430,7 @@ Public Class PlateEvidencijaForm
                         Exit Sub
                     End If
                 Catch ex As Exception
+                    clPlateClnt.Abort()
                     GlobalServiceMessage("PlateEvidencijaForm_Verificiraj", ex.Message)
                     Exit Sub
                 End Try
@@ -611,6 +618,7 @@ Public Class PlateEvidencijaForm
 
     Private Sub EvidencijaCallBack(isNew As Boolean, EV_ID As Int32, EV_GODINA As Int32, EV_MJESEC As Int32, MJESEC As String, EV_DIO As Int32, EV_RADNIKID As String, RADNIK As String, EV_VRSTARADAID As Int32, VRSTARADA As String, EV_PRIJAVIO As Guid, PRIJAVIO As String, EV_VERIFICIRAO As Guid, VERIFICIRAO As String, EV_DATUM As Date, EV_NAPOMENA As String, ODJEL As String, EV_SATI As Decimal)
         Dim findPeriod As Boolean = False
+        Dim prevPeriodHandle As Int32 = GVPeriod.FocusedRowHandle
         For i As Integer = 0 To GVPeriod.RowCount - 1
             Dim ev_g As Integer = CType(GVPeriod.GetRowCellValue(i, colEV_GODINA), Integer)
             Dim ev_m As Integer = CType(GVPeriod.GetRowCellValue(i, colEV_MJESEC), Integer)
@@ -643,9 +651,9 @@ Public Class PlateEvidencijaForm
                 Exit For
             End If
         Next
-        ' A period that was just added to the list has no rows in the current table, so the whole
-        ' grid is fetched again rather than patched.
-        If Not findPeriod Then
+        ' A period that was just added to the list, or one that was not focused, has no rows in the
+        ' current table, so the whole grid is fetched again rather than patched.
+        If Not findPeriod OrElse GVPeriod.FocusedRowHandle <> prevPeriodHandle Then
             PopulateGRID()
             Exit Sub
         End If
@@ -743,6 +751,7 @@ Public Class PlateEvidencijaForm
                     clPlateClnt.Evidencija_Brisi(gFirmaGUID, CInt(EV_ID))
                     clPlateClnt.Close()
                 Catch ex As Exception
+                    clPlateClnt.Abort()
                     GlobalServiceMessage("PlateEvidencijaForm_Brisi", ex.Message)
                     Exit Sub
                 End Try
@@ -781,6 +790,7 @@ Public Class PlateEvidencijaForm
                         clPlateClnt.Evidencija_BrisiSVE(gFirmaGUID, EV_GODINA, EV_MJESEC, EV_DIO)
                         clPlateClnt.Close()
                     Catch ex As Exception
+                        clPlateClnt.Abort()
                         GlobalServiceMessage("PlateEvidencijaForm_BrisiSVE", ex.Message)
                         Exit Sub
                     End Try
@@ -936,11 +946,11 @@ Public Class PlateEvidencijaForm
         Dim sHeaderCriteria As String = ""
         Dim sFooterLeft As String = My.Application.Info.Copyright
         Dim sFooterCenter As String = "[Page # of Pages #]"
-        Dim sFooterRight As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim sFooterRight As String = GetUser.Ime & " " & Microsoft.VisualBasic.Left(GetUser.Prezime, 1) & ". "
         If GetFirma.DatumNaDokumentima Then
-            sFooterRight = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            sFooterRight = GetUser.Ime & " " & Microsoft.VisualBasic.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            sFooterRight = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            sFooterRight = GetUser.Ime & " " & Microsoft.VisualBasic.Left(GetUser.Prezime, 1) & ". "
         End If
         With TryCast(PrintableComponentLink1.PageHeaderFooter, DevExpress.XtraPrinting.PageHeaderFooter)
             ' The print link is reused, so header and footer content is cleared before each run.
