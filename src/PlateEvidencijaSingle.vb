@@ -180,6 +180,7 @@ Public Class PlateEvidencijaSingle
             End If
 
         Catch ex As Exception
+            BL_Client.Abort()
             GlobalServiceMessage("PlateEvidencijaSingle-PopulateCBORadnici", ex.ToString)
             Exit Sub
         End Try
@@ -318,6 +319,7 @@ Public Class PlateEvidencijaSingle
             dt = WCF_Client.Evidencija_Load(gFirmaGUID, Me.MyID).Tables(0)
             WCF_Client.Close()
         Catch ex As Exception
+            WCF_Client.Abort()
             GlobalServiceMessage("PlateEvidencijaForm_LoadFields", ex.Message)
             Exit Sub
         End Try
@@ -485,6 +487,7 @@ Public Class PlateEvidencijaSingle
                     Exit Sub
                 End If
             Catch ex As Exception
+                WCF_Client.Abort()
                 GlobalServiceMessage("PlateEvidencijaSingle_DopuniSateDnevne", ex.Message)
                 Exit Sub
             End Try
@@ -611,6 +614,7 @@ Public Class PlateEvidencijaSingle
 
             WCF_Client.Close()
         Catch ex As Exception
+            WCF_Client.Abort()
             GlobalServiceMessage("PlateEvidencijaForm_Snimi", ex.Message)
             Exit Sub
         End Try
