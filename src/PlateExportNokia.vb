@@ -19,8 +19,11 @@ Public Class PlateExportNokia
     End Sub
 
     Private Sub btnBrowse_Click(sender As Object, e As EventArgs) Handles btnBrowse.Click
+        Dim prethodnaDatoteka As String = ExcelKontrola.Options.Save.CurrentFileName
         ExcelKontrola.LoadDocument()
-        ucitaoTemplate = True
+        If ExcelKontrola.Options.Save.CurrentFileName <> prethodnaDatoteka Then
+            ucitaoTemplate = True
+        End If
     End Sub
 
     Private Sub btnSnimi_Click(sender As Object, e As EventArgs) Handles btnSnimi.Click
@@ -307,7 +310,7 @@ Public Class classNarudzbe
             SQLComm.ExecuteNonQuery()
             SQLComm.Dispose()
         Catch ex As Exception
-
+            Throw
         Finally
             ' Closes only when Open succeeded, and the connection is disposed whether or not the
             ' insert ran.
