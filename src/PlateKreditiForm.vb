@@ -265,6 +265,7 @@ Public Class PlateKreditiForm
     Private Sub Brisi()
         If btnBrisi.Enabled Then
             Dim rowHandle As Integer = GView.FocusedRowHandle
+            If rowHandle < 0 Then Exit Sub
             Dim rowid As Integer = CInt(GView.GetRowCellValue(rowHandle, colKR_ID))
             modPomocneFunkcije.ShowYesNo(LR(2362, -1) & " " & GView.GetRowCellValue(rowHandle, colRADNIK) & " - " & GView.GetRowCellValue(rowHandle, colKREDITOR), "", "lorneTra EDI", False)
             If gYesNo = 0 Then Exit Sub
@@ -394,8 +395,9 @@ Public Class PlateKreditiForm
         dr("KREDITOR") = lbnKreditor.Text
         dr("RADNIK") = lbnZaposleni.Text
 
-        ' The return value replaces myID. -1 means the save did not go through: the edit panel
-        ' stays open and the table gets no AcceptChanges.
+        ' The return value replaces myID on success. -1 means the save did not go through: the
+        ' edit panel stays open, myID and the edited row are restored, and the table gets no
+        ' AcceptChanges.
         myID = classPlateKrediti.SnimiSifrarnik(dr, isNew)
 
         If myID <> -1 Then
@@ -420,6 +422,9 @@ Public Class PlateKreditiForm
             Sviraj("STAVKA")
             LockBasicWindow(False)
             ButtonsEnabled()
+        Else
+            myID = rowID
+            If Not isNew Then dr.RejectChanges()
         End If
     End Sub
     Private Sub Printaj()
@@ -428,13 +433,13 @@ Public Class PlateKreditiForm
         Dim Naslov As String = String.Format("{0}-{1}", LR(91, -1), LR(1897, -1))
         Dim Copyright As String = My.Application.Info.Copyright
         Dim numOfPages As String = "[Page # of Pages #]"
-        ' Uses the first letter of the surname, which requires a non-empty Prezime.
-        Dim DOK_STR_DATUM As String = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". "
+        ' Uses the first letter of the surname, or nothing when Prezime is empty.
+        Dim DOK_STR_DATUM As String = GetUser.Ime + " " + Mid(GetUser.Prezime, 1, 1) + ". "
 
         If GetFirma.DatumNaDokumentima Then
-            DOK_STR_DATUM = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". " + Now
+            DOK_STR_DATUM = GetUser.Ime + " " + Mid(GetUser.Prezime, 1, 1) + ". " + Now
         Else
-            DOK_STR_DATUM = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". "
+            DOK_STR_DATUM = GetUser.Ime + " " + Mid(GetUser.Prezime, 1, 1) + ". "
         End If
 
         Dim pf As PageHeaderFooter = TryCast(PrintableComponent11.PageHeaderFooter, PageHeaderFooter)
@@ -488,7 +493,7 @@ Public Class PlateKreditiForm
                     txtFound.Text = String.Empty
                     lbnKreditor.Text = String.Empty
                 End If
-                novPartner.Close()
+                novPartner.Dispose()
             End If
             cPartner.Dispose()
         Else
@@ -514,7 +519,7 @@ Public Class PlateKreditiForm
                     txtFound.Text = String.Empty
                     lbnZaposleni.Text = String.Empty
                 End If
-                novPartner.Close()
+                novPartner.Dispose()
             End If
             cPartner.Dispose()
         Else
@@ -691,15 +696,19 @@ Public Class PlateKreditiForm
                             'ovdje provjera da li sifra objekta, kontragent ima trebaju li sifra novih partnera I SL
                             cPartner = New classPartneri(CStr(DT.Rows(i).Item("KR_KREDITORID")))
                             If cPartner.Naziv = "" Then
+                                cPartner.Dispose()
                                 MsgBox("Partner ne postoji " & DT.Rows(i).Item("KR_KREDITORID"), vbExclamation, "UPOZORENJE")
                                 Exit Sub
                             End If
+                            cPartner.Dispose()
 
                             cPartner = New classPartneri(CStr(DT.Rows(i).Item("KR_RADNIKID")))
                             If cPartner.Naziv = "" Then
+                                cPartner.Dispose()
                                 MsgBox("Partner ne postoji " & DT.Rows(i).Item("KR_RADNIKID"), vbExclamation, "UPOZORENJE")
                                 Exit Sub
                             End If
+                            cPartner.Dispose()
                         Next
                     End If
 
@@ -728,6 +737,12 @@ Public Class PlateKreditiForm
                         SetHourGlass(False)
                         GlobalServiceMessage("ExcellCallBack_KreditiSifrarnik_ImportExcel_Novi", ex.ToString)
                         Exit Sub
+                    Finally
+                        If FinSoap.State = System.ServiceModel.CommunicationState.Faulted Then
+                            FinSoap.Abort()
+                        Else
+                            FinSoap.Close()
+                        End If
                     End Try
 
                     ' Reloads the whole table, so the imported rows appear with their
@@ -737,6 +752,8 @@ Public Class PlateKreditiForm
                     SetHourGlass(False)
                     WarningMessage(ex.Message)
                     Exit Sub
+                Finally
+                    SetHourGlass(False)
                 End Try
 
             End If
