@@ -443,8 +443,9 @@ Public Class PlateOsnoviceForm
 
         ' SnimiSifrarnik returns the saved ID, or -1 on failure. On -1 the form stays in edit mode
         ' so the user can retry or cancel.
-        Me.myID = classPlateOsnovice.SnimiSifrarnik(row, isNew)
-        If Me.myID <> -1 Then
+        Dim snimljeniID As Integer = classPlateOsnovice.SnimiSifrarnik(row, isNew)
+        If snimljeniID <> -1 Then
+            Me.myID = snimljeniID
             If isNew Then
                 ' The new row went into the table with PLOS_ID 0, so it is found here by that 0
                 ' and then given the ID returned by the save. This relies on no other row having
@@ -463,6 +464,8 @@ Public Class PlateOsnoviceForm
             Sviraj("STAVKA")
             LockBasicWindow(False)
 
+        ElseIf Not isNew Then
+            row.RejectChanges()
         End If
     End Sub
 
@@ -471,12 +474,11 @@ Public Class PlateOsnoviceForm
         Dim naslovIzvjestaja As String = LR(91, -1) & "-" & LR(22, -1)
         Dim copyRight As String = My.Application.Info.Copyright
         Dim brStrFix As String = "[Page # of Pages #]"
-        ' Assumes a non-empty surname. Substring(0, 1) throws on an empty one.
-        Dim userIme As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) + ". "
+        Dim userIme As String = GetUser.Ime & " " & Mid(GetUser.Prezime, 1, 1) + ". "
         If GetFirma.DatumNaDokumentima Then
-            userIme = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) + ". " & Now()
+            userIme = GetUser.Ime & " " & Mid(GetUser.Prezime, 1, 1) + ". " & Now()
         Else
-            userIme = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) + ". "
+            userIme = GetUser.Ime & " " & Mid(GetUser.Prezime, 1, 1) + ". "
         End If
 
 
@@ -529,6 +531,7 @@ Public Class PlateOsnoviceForm
     End Sub
 
     Private Sub cm_Veza_Click(sender As Object, e As EventArgs) Handles cm_Veza.Click
+        If GetUser.UserRights.Item(gFirmaGUID).Pravo2 = 0 Then Return
         Dim veza As String = NullToPrazno(Me.GView.GetFocusedRowCellValue(colPLOS_VEZA))
         Dim plosID As Integer = Me.GView.GetFocusedRowCellValue(colPLOS_ID)
         Dim noviIznos As String = ""
@@ -555,6 +558,7 @@ Public Class PlateOsnoviceForm
                     Me.GView.SetFocusedRowCellValue(colPLOS_VEZA, noviIznos)
                 End If
             Catch ex As Exception
+                klijent.Abort()
                 ' Service failures are reported here, and the grid keeps the old link code.
                 GlobalServiceMessage("cm_Veza_Click", ex.ToString)
             End Try
