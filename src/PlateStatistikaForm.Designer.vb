@@ -891,7 +891,7 @@ Partial Class PlateStatistikaForm
         'colBENEFICIRANISIFRA
         '
         Me.colBENEFICIRANISIFRA.AreaIndex = 0
-        Me.colBENEFICIRANISIFRA.FieldName = "BENEFIRICANISIFRA"
+        Me.colBENEFICIRANISIFRA.FieldName = "BENEFICIRANISIFRA"
         Me.colBENEFICIRANISIFRA.Name = "colBENEFICIRANISIFRA"
         '
         'colTIP
