@@ -53,8 +53,10 @@ Public Class PlociceReport
             lblObrJed.Text = LR(290, -1) & ":"
         End If
 
-        DataSource = pDataSet.Tables(0)
-        DataMember = "DTFIELED5"
+        If pDataSet.Tables.Count > 0 Then
+            DataSource = pDataSet.Tables(0)
+            DataMember = "DTFIELED5"
+        End If
 
         pDataSet.Dispose()
 
