@@ -258,6 +258,8 @@ Partial Public Class PolitikeForm
 			Else
 				PopulateGrid()
 			End If
+		Else
+			WarningMessage(rezBrisanja)
 		End If
 
 	End Sub
@@ -271,11 +273,11 @@ Partial Public Class PolitikeForm
 		' DevExpress replaces this placeholder with the page number and page count.
 		Dim FooterArea2PageXofN As String = "[Page # of Pages #]"
 
-		Dim FooterArea3 As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+		Dim FooterArea3 As String = GetUser.Ime & " " & Mid(GetUser.Prezime, 1, 1) & ". "
 		If GetFirma.DatumNaDokumentima = True Then
-			FooterArea3 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+			FooterArea3 = GetUser.Ime & " " & Mid(GetUser.Prezime, 1, 1) & ". " & Now
 		Else
-			FooterArea3 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+			FooterArea3 = GetUser.Ime & " " & Mid(GetUser.Prezime, 1, 1) & ". "
 		End If
 
 		' Retrieving the standard object representing the page header and footer.
