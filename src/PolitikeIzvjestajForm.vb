@@ -77,9 +77,11 @@ Public Class PolitikeIzvjestajForm
                 DS = .Politike_Print_CBONaziv(gFirmaGUID)
                 .Close()
             Catch ex As WebException
+                .Abort()
                 GlobalServiceMessage("PolitikeIzvjestajForm-PopulateCBONaziv", ex.ToString)
                 Return
             Catch ex As Exception
+                .Abort()
                 WarningMessage(ex.ToString)
                 Return
             End Try
