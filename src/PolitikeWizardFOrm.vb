@@ -266,6 +266,7 @@ Public Class PolitikeWizardForm
                         MyPic = MyPic + 2
                     Else
                         MyPic = MyPic + 3
+                        myCheckArtikli = True
                     End If
                 Else
                     MyPic += 1
@@ -282,6 +283,7 @@ Public Class PolitikeWizardForm
                     MyPic += 1
                 Else
                     MyPic += 2
+                    myCheckArtikli = True
                 End If
                 Postavi()
             Case 7
@@ -433,11 +435,14 @@ Public Class PolitikeWizardForm
         ' The total shown in the header drops by one for each step skipped for lack of data.
         ' Example: no brands gives "3/8" on the manufacturer step.
         Dim MaxPic As Integer = 9
+        Dim ShowPic As Integer = MyPic
         If myCheckMarka = 2 Then
             MaxPic = MaxPic - 1
+            If MyPic > 4 Then ShowPic = ShowPic - 1
         End If
         If myCheckRang = 2 Then
             MaxPic = MaxPic - 1
+            If MyPic > 6 Then ShowPic = ShowPic - 1
         End If
         Select Case MyPic
             Case 1
@@ -481,14 +486,14 @@ Public Class PolitikeWizardForm
                     ceSVI.Checked = False
                 End If
             Case 5
-                Me.lblTip.Text = CType(MyPic, String) & "/" & CType(MaxPic, String) & " - " & LR(2198, -1)
+                Me.lblTip.Text = CType(ShowPic, String) & "/" & CType(MaxPic, String) & " - " & LR(2198, -1)
                 Me.GCGrupe.Location = New Point(12, 114)
                 Me.GCGrupe.Visible = True
                 Me.ceSVI.Visible = True
                 Me.ceSVI.Checked = MyCheckGrupe
 
             Case 6
-                Me.lblTip.Text = CType(MyPic, String) & "/" & CType(MaxPic, String) & " - " & LR(1443, -1)
+                Me.lblTip.Text = CType(ShowPic, String) & "/" & CType(MaxPic, String) & " - " & LR(1443, -1)
                 Me.GCRang.Location = New Point(12, 114)
                 Me.GCRang.Visible = True
                 Me.ceSVI.Visible = True
@@ -498,19 +503,19 @@ Public Class PolitikeWizardForm
                     ceSVI.Checked = False
                 End If
             Case 7
-                Me.lblTip.Text = CType(MyPic, String) & "/" & CType(MaxPic, String) & " - " & LR(2304, -1)
+                Me.lblTip.Text = CType(ShowPic, String) & "/" & CType(MaxPic, String) & " - " & LR(2304, -1)
                 Me.GCArtikal.Location = New Point(12, 114)
                 Me.GCArtikal.Visible = True
                 Me.ceSVI.Visible = True
                 Me.ceSVI.Checked = myCheckArtikli
             Case 8
-                Me.lblTip.Text = CType(MyPic, String) & "/" & CType(MaxPic, String) & " - " & LR(479, -1)
+                Me.lblTip.Text = CType(ShowPic, String) & "/" & CType(MaxPic, String) & " - " & LR(479, -1)
                 Me.GCSkladiste.Location = New Point(12, 114)
                 Me.GCSkladiste.Visible = True
                 Me.ceSVI.Visible = True
                 ceSVI.Checked = myCheckSklad
             Case 9
-                Me.lblTip.Text = CType(MyPic, String) & "/" & CType(MaxPic, String) & " - " & LR(1630, -1)
+                Me.lblTip.Text = CType(ShowPic, String) & "/" & CType(MaxPic, String) & " - " & LR(1630, -1)
                 Me.GPWelcome.Location = New Point(12, 114)
                 Me.GPWelcome.Visible = True
                 btnNext.Text = LR(162, 0)
