@@ -182,7 +182,9 @@ Partial Public Class PomocniDokumentiForm
             e.Painter.DrawObject(e.Info)
             'Basic
             Dim r As Rectangle = e.Bounds
-            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), r)
+            Using b As New SolidBrush(Color.FromArgb(100, 255, 0, 0))
+                e.Cache.FillRectangle(b, r)
+            End Using
             'Make some changes
             r.Height -= 1
             r.Width -= 1
@@ -217,7 +219,9 @@ Partial Public Class PomocniDokumentiForm
             e.Painter.DrawObject(e.Info)
             'Basic
             Dim r As Rectangle = e.Bounds
-            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), r)
+            Using b As New SolidBrush(Color.FromArgb(100, 255, 0, 0))
+                e.Cache.FillRectangle(b, r)
+            End Using
             'Make some changes
             r.Height -= 1
             r.Width -= 1
