@@ -111,13 +111,13 @@ Partial Public Class PomocniDokumentiForm
             For i = 0 To Me.GVSta.RowCount - 1
                 sSifra = NullToPrazno(Me.GVSta.GetRowCellValue(i, Me.colPS_SIFRA)).Trim()
                 If sSifra <> "" Then
-                    sOutput += sSifra + ";"
+                    sOutput += CsvPolje(sSifra) + ";"
                     myarti = New classArtikal(sSifra)
-                    sOutput += myarti.Naziv + ";"
+                    sOutput += CsvPolje(myarti.Naziv) + ";"
                     ' Line breaks in Naziv2 are replaced so each article stays on one CSV line.
-                    sOutput += myarti.Naziv2.Replace(vbCrLf, " ") + ";" 'Napomena
-                    sOutput += myarti.JM + ";"
-                    sOutput += myarti.KatBr + ";" 'Kataloski broj
+                    sOutput += CsvPolje(myarti.Naziv2.Replace(vbCrLf, " ")) + ";" 'Napomena
+                    sOutput += CsvPolje(myarti.JM) + ";"
+                    sOutput += CsvPolje(myarti.KatBr) + ";" 'Kataloski broj
                     sOutput += myarti.Pakovanje & ";"
                     If NullToPrazno(myarti.ProizvId) <> "" Then
                         myPartner = New classPartneri(myarti.ProizvId)
@@ -215,10 +215,11 @@ Partial Public Class PomocniDokumentiForm
         End If
         If sOutput <> "" Then
             Dim path As String = My.Computer.FileSystem.SpecialDirectories.Desktop
+            Dim sBrojZaIme As String = String.Join("_", sBrojDokPredracuna.Replace(" ", "").Split(IO.Path.GetInvalidFileNameChars()))
             If path.EndsWith("\") Then
-                path = path + "Deklaracije_PomDok_" + sBrojDokPredracuna.Replace(" ", "") + ".csv"
+                path = path + "Deklaracije_PomDok_" + sBrojZaIme + ".csv"
             Else
-                path = path + "\Deklaracije_PomDok_" + sBrojDokPredracuna.Replace(" ", "") + ".csv"
+                path = path + "\Deklaracije_PomDok_" + sBrojZaIme + ".csv"
             End If
 
             ' Encoding.Unicode writes UTF-16 little-endian. GetBytes adds no byte-order mark, so
@@ -240,6 +241,14 @@ Partial Public Class PomocniDokumentiForm
             End If
         End If
     End Sub
+
+    Private Function CsvPolje(ByVal s As String) As String
+        If s Is Nothing Then Return ""
+        If s.IndexOfAny(New Char() {";"c, ControlChars.Cr, ControlChars.Lf}) >= 0 Then
+            Return """" & s.Replace("""", """""") & """"
+        End If
+        Return s
+    End Function
 
     Private Sub btnServisi_Click(sender As System.Object, e As System.EventArgs) Handles btnServisi.Click
 
