@@ -105,17 +105,21 @@ Partial Public Class PomocniDokumentiForm
         If gYesNo = 0 Then
             Exit Sub
         Else
-            zagId = CInt(GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colPZ_ID))
             myFazRowIndex = GVZag.FocusedRowHandle
-            Dim rezult As String = classServisiRM.PomDok_DeleteZag(zagId)
+            Dim zagIds As New List(Of Integer)
+            Dim zagRedovi As New List(Of DataRow)
+            For Each rowHandle In GVZag.GetSelectedRows
+                zagIds.Add(CInt(GVZag.GetRowCellValue(rowHandle, colPZ_ID)))
+                zagRedovi.Add(GVZag.GetDataRow(rowHandle))
+            Next
+            ' An empty result means the service call succeeded, and only then is that selected
+            ' row removed from the local table.
+            For i As Integer = 0 To zagIds.Count - 1
+                zagId = zagIds(i)
+                Dim rezult As String = classServisiRM.PomDok_DeleteZag(zagId)
+                If String.IsNullOrEmpty(rezult) Then dtZag.Rows.Remove(zagRedovi(i))
+            Next
             zagId = -1
-            ' An empty result means the service call succeeded, and only then are the selected
-            ' rows removed from the local table.
-            If String.IsNullOrEmpty(rezult) Then
-                For Each rowHandle In GVZag.GetSelectedRows
-                    dtZag.Rows.Remove(GVZag.GetDataRow(rowHandle))
-                Next
-            End If
 
         End If
 
@@ -162,16 +166,20 @@ Partial Public Class PomocniDokumentiForm
         If gYesNo = 0 Then
             Exit Sub
         Else
-            staId = CInt(GVSta.GetFocusedRowCellValue(colPS_ID))
             myFasRowIndex = GVSta.FocusedRowHandle
-            Dim rezult As String = classServisiRM.PomDok_DeleteSta(staId)
-            staId = -1
+            Dim staIds As New List(Of Integer)
+            Dim staRedovi As New List(Of DataRow)
+            For Each rowHandle In GVSta.GetSelectedRows
+                staIds.Add(CInt(GVSta.GetRowCellValue(rowHandle, colPS_ID)))
+                staRedovi.Add(GVSta.GetDataRow(rowHandle))
+            Next
             ' Rows are removed locally only when the service returns an empty string.
-            If String.IsNullOrEmpty(rezult) Then
-                For Each rowHandle In GVSta.GetSelectedRows
-                    dtSta.Rows.Remove(GVSta.GetDataRow(rowHandle))
-                Next
-            End If
+            For i As Integer = 0 To staIds.Count - 1
+                staId = staIds(i)
+                Dim rezult As String = classServisiRM.PomDok_DeleteSta(staId)
+                If String.IsNullOrEmpty(rezult) Then dtSta.Rows.Remove(staRedovi(i))
+            Next
+            staId = -1
 
         End If
 
@@ -378,14 +386,13 @@ Partial Public Class PomocniDokumentiForm
         Dim sFooter As String = LR(109, -1) 'Footer 
         Dim sCopyRight As String = My.Application.Info.Copyright
         Dim sCurrentPage As String = "[Page # of Pages #]"
-        ' Prezime must be non-empty, because Substring(0, 1) throws on an empty string.
-        Dim sUser As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim sUser As String = GetUser.Ime & " " & Mid(GetUser.Prezime, 1, 1) & ". "
         ' The print date and time are added only when the company setting asks for dates on
         ' documents.
         If GetFirma.DatumNaDokumentima Then
-            sUser = String.Format("{0} {1}. {2}", GetUser.Ime, GetUser.Prezime.Substring(0, 1), Now)
+            sUser = String.Format("{0} {1}. {2}", GetUser.Ime, Mid(GetUser.Prezime, 1, 1), Now)
         Else
-            sUser = String.Format("{0} {1}. ", GetUser.Ime, GetUser.Prezime.Substring(0, 1))
+            sUser = String.Format("{0} {1}. ", GetUser.Ime, Mid(GetUser.Prezime, 1, 1))
         End If
         Dim phf As PageHeaderFooter = TryCast(PrintableComponentLink1.PageHeaderFooter, PageHeaderFooter)
         ' The page header is left empty because the title is drawn in CreateReportHeaderArea.
@@ -403,7 +410,7 @@ Partial Public Class PomocniDokumentiForm
     Private Sub PrintableComponentLink1_CreateReportFooterArea(sender As Object, e As CreateAreaEventArgs) Handles PrintableComponentLink1.CreateReportFooterArea
         ' The note goes on the first 20-unit line of the report footer, and the label goes on the
         ' line below it.
-        Dim newTextBrick As TextBrick = e.Graph.DrawString(GVZag.GetFocusedRowCellValue(colPZ_NAPOMENA), Color.Black, New RectangleF(0, 0, e.Graph.ClientPageSize.Width, 20), BorderSide.None)
+        Dim newTextBrick As TextBrick = e.Graph.DrawString(NullToPrazno(GVZag.GetFocusedRowCellValue(colPZ_NAPOMENA)), Color.Black, New RectangleF(0, 0, e.Graph.ClientPageSize.Width, 20), BorderSide.None)
         newTextBrick.Font = New Font("Tahoma", 8.25!, FontStyle.Italic)
         newTextBrick.StringFormat = New BrickStringFormat(StringAlignment.Center, StringAlignment.Center)
 
@@ -428,7 +435,7 @@ Partial Public Class PomocniDokumentiForm
         ' The company name sits top-left in a fixed 150×25 box.
         e.Graph.DrawString(GetFirma.FirmaIme, Color.Black, New RectangleF(0, 0, 150, 25), BorderSide.None).Font = New Font("Tahoma", 8.25!, FontStyle.Regular)
 
-        textBrick1.StringFormat = New BrickStringFormat(StringAlignment.Near)
+        textBrick1.StringFormat = New BrickStringFormat(StringAlignment.Center)
     End Sub
 
     Private Sub LoadUserSettings()
