@@ -183,6 +183,7 @@ Partial Public Class PomocniDokumentiForm
                 iReturn = False
             End If
             fp.Close()
+            fp.Dispose()
         End If
         ' cPartner is disposed after every check, whether or not the partner was found.
         cPartner.Dispose()
@@ -353,10 +354,18 @@ Partial Public Class PomocniDokumentiForm
 
     Private Sub PopulateStanjaArtiklaPoSkladistima(ZaSifru As String)
         If gOnlineOffLine <> 1 Then Exit Sub
-        If myArtikalStruktura.Vrsta = "347" Then Exit Sub
+        Dim vrsta As String = Nothing
+        Dim datDok As Object = Nothing
+        Dim stavkaId As Integer
+        Me.Invoke(New MethodInvoker(Sub()
+                                        vrsta = myArtikalStruktura.Vrsta
+                                        datDok = GVZag.GetFocusedRowCellValue(colPZ_DATDOK)
+                                        stavkaId = staId
+                                    End Sub))
+        If vrsta = "347" Then Exit Sub
         Dim csaStanje As New classRMSta(Me, "StanjaPoSkladistima", Me.Name)
         ' The stock query uses the focused header's document date and the line being edited.
-        stanjeArtiklaThread = New Threading.Thread(Sub() csaStanje.StanjeArtiklaPoSkladistimaAsync(0, ZaSifru, CDate(GVZag.GetFocusedRowCellValue(colPZ_DATDOK)), staId))
+        stanjeArtiklaThread = New Threading.Thread(Sub() csaStanje.StanjeArtiklaPoSkladistimaAsync(0, ZaSifru, CDate(datDok), stavkaId))
         ' A background thread does not keep the process alive when the application exits.
         stanjeArtiklaThread.IsBackground = True
         stanjeArtiklaThread.Name = "StanjeArtikla"
