@@ -164,6 +164,7 @@ Public Class PopustiForm
       End If
 
     Catch ex As Exception
+      prms.Abort()
       WarningMessage(ex.Message)
       Exit Sub
     End Try
@@ -201,14 +202,13 @@ Public Class PopustiForm
     Dim text3 As String = ""
     Dim autor As String = My.Application.Info.Copyright
     Dim footerLijevo As String = "[Page # of Pages #]"
-    ' Prezime must be non-empty, since Substring(0, 1) throws otherwise.
-    Dim footerDesno As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+    Dim footerDesno As String = GetUser.Ime & " " & Mid(GetUser.Prezime, 1, 1) & ". "
 
     If GetFirma.DatumNaDokumentima = True Then
-      footerDesno = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Date.Now
+      footerDesno = GetUser.Ime & " " & Mid(GetUser.Prezime, 1, 1) & ". " & Date.Now
 
     Else
-      footerDesno = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+      footerDesno = GetUser.Ime & " " & Mid(GetUser.Prezime, 1, 1) & ". "
 
     End If
 
