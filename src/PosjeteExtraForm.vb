@@ -278,7 +278,9 @@ Public Class PosjeteExtraForm
 
         Try
             ' MyID identifies the stay being saved.
-            S.ExtraUsluge_Snimi(gFirmaGUID, MyID, CType(GControl.DataSource, DataSet), ErrorMSG)
+            Dim ds As New DataSet
+            ds.Tables.Add(CType(GControl.DataSource, DataTable).Copy())
+            S.ExtraUsluge_Snimi(gFirmaGUID, MyID, ds, ErrorMSG)
             S.Close()
             ' The service reports failure through ErrorMSG rather than an exception. Exiting keeps
             ' the form open so the edits are not lost.
@@ -288,9 +290,11 @@ Public Class PosjeteExtraForm
             End If
 
         Catch Ex As Net.WebException
+            S.Abort()
             GlobalServiceMessage("PosjeteExtraForm-Snimi", Ex.ToString)
             Exit Sub
         Catch ex1 As Exception
+            S.Abort()
             WarningMessage("PosjeteExtraForm-Snimi:" & ex1.ToString)
             Exit Sub
         End Try
