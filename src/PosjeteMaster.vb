@@ -18,7 +18,7 @@ Public Class PosjeteMaster
         PopulateGV()
         ' Only master mode pre-ticks linked rooms. Copy mode (any non-zero isCopyRez) starts with
         ' nothing ticked.
-        If isCopyRez = 0 Then
+        If isCopyRez = 0 AndAlso selektiranO IsNot Nothing Then
             LoadFields()
         End If
 
@@ -53,9 +53,11 @@ Public Class PosjeteMaster
             ds = cHotel.Master_PopulateGrid(gFirmaGUID, gHotel_ObjekatID, MyID)
             cHotel.Close()
         Catch ex As System.Net.WebException
+            cHotel.Abort()
             GlobalServiceMessage("PosjeteMaster-PopulateGV", ex.ToString)
             Exit Sub
         Catch ex As Exception
+            cHotel.Abort()
             WarningMessage(ex.ToString)
             Exit Sub
         End Try
@@ -91,9 +93,11 @@ Public Class PosjeteMaster
             dtblFields = cHotel.Master_LoadFields(gFirmaGUID, gHotel_ObjekatID, myGrupaID, MyID).Tables(0)
             cHotel.Close()
         Catch ex As System.Net.WebException
+            cHotel.Abort()
             GlobalServiceMessage("PosjeteMaster-LoadFields", ex.ToString)
             Exit Sub
         Catch ex As Exception
+            cHotel.Abort()
             WarningMessage(ex.ToString)
             Exit Sub
         End Try
@@ -173,9 +177,11 @@ Public Class PosjeteMaster
                 Exit Sub
             End If
         Catch ex As System.Net.WebException
+            cHotel.Abort()
             GlobalServiceMessage("PosjeteMaster-Snimi", ex.ToString)
             Exit Sub
         Catch ex As Exception
+            cHotel.Abort()
             WarningMessage(ex.ToString)
             Exit Sub
         End Try
@@ -226,9 +232,11 @@ Public Class PosjeteMaster
                 Exit Sub
             End If
         Catch ex As System.Net.WebException
+            cHotel.Abort()
             GlobalServiceMessage("PosjeteMaster-Snimi", ex.ToString)
             Exit Sub
         Catch ex As Exception
+            cHotel.Abort()
             WarningMessage(ex.ToString)
             Exit Sub
         End Try
