@@ -19,10 +19,12 @@ Public Class PosjeteSingleBrowse
             dsLocal = svc.PosjeteSingleBrowse(gFirmaGUID)
             svc.Close()
         Catch ex As System.Net.WebException
+            svc.Abort()
             GlobalServiceMessage("classObjekti-PopulateGrid", ex.ToString)
             ' On failure the grid stays unbound.
             Exit Sub
         Catch ex As Exception
+            svc.Abort()
             WarningMessage(ex.ToString)
             Exit Sub
         End Try
