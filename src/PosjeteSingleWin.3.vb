@@ -85,9 +85,11 @@ Partial Public Class PosjeteSingleWin
             End If
 
         Catch wex As Net.WebException
+            myService.Abort()
             GlobalServiceMessage("PosjeteSingleWin-PopulateRepositoryEvents", wex.ToString)
             Exit Sub
         Catch ex As Exception
+            myService.Abort()
             WarningMessage(ex.ToString)
             Exit Sub
         End Try
@@ -144,9 +146,11 @@ Partial Public Class PosjeteSingleWin
             dTable = fDataView.ToTable
             fDataView.Dispose()
         Catch wex As Net.WebException
+            myService.Abort()
             GlobalServiceMessage("PosjeteSingleWin-PopulateRepositoryUsluge", wex.ToString)
             Exit Sub
         Catch ex As Exception
+            myService.Abort()
             WarningMessage(ex.ToString)
             Exit Sub
         End Try
@@ -207,9 +211,11 @@ Partial Public Class PosjeteSingleWin
             dTable = myService.Posjete_PopulateRepositorySobe(gFirmaGUID, gHotel_ObjekatID).Tables(0)
             myService.Close()
         Catch wex As Net.WebException
+            myService.Abort()
             GlobalServiceMessage("PosjeteSingleWin-PopulateRepositorySobe", wex.ToString)
             Exit Sub
         Catch ex As Exception
+            myService.Abort()
             WarningMessage(ex.ToString)
             Exit Sub
         End Try
@@ -258,9 +264,11 @@ Partial Public Class PosjeteSingleWin
             dSet = myService.Posjete_PopulateRepositoryTipKat(gFirmaGUID, Lang)
             myService.Close()
         Catch wex As Net.WebException
+            myService.Abort()
             GlobalServiceMessage("PosjeteSingleWin-PopulateRepositoryOther", wex.ToString)
             Exit Sub
         Catch ex As Exception
+            myService.Abort()
             WarningMessage(ex.ToString)
             Exit Sub
         End Try
