@@ -139,10 +139,9 @@ Public Class IOSReport
 #Region "FooterText"
         txtCopyRight.Text = My.Application.Info.Copyright.ToString()
         If GetFirma().DatumNaDokumentima Then
-            ' Prezime must not be empty, because Substring(0, 1) throws on an empty string.
-            txtUser.Text = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". " & Now()
+            txtUser.Text = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". " & Now()
         Else
-            txtUser.Text = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". "
+            txtUser.Text = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". "
         End If
 #End Region
     End Sub
