@@ -36,9 +36,9 @@ Partial Public Class GKDnevniForm
                 Dim mypath() As String = res.Split("|")
                 Dim myext As String = Path.GetExtension(mypath(0).ToString)
 
-                ' The DOCFLAG value is chosen from the extension. The match is case-sensitive, so
-                ' for example ".PDF" falls through to flag 5.
-                Select Case myext
+                ' The DOCFLAG value is chosen from the extension. The match ignores case, so
+                ' for example ".PDF" gets flag 4.
+                Select Case LCase(myext)
                     Case ".doc", ".docx"
                         myview.SetFocusedRowCellValue(col_DOCFLAG, 6)
                     Case ".xls", ".xlsx"
@@ -94,7 +94,7 @@ Partial Public Class GKDnevniForm
         If myrowhandle >= 0 Then
 
 
-            Select Case myext
+            Select Case LCase(myext)
                 Case ".doc", ".docx"
                     GView.SetRowCellValue(myrowhandle, col_DOCFLAG, 6)
                 Case ".xls", ".xlsx"
