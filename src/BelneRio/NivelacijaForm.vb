@@ -420,7 +420,7 @@ Partial Public Class NivelacijaForm
 
                 ' The extension-to-DOCFLAG mapping is repeated in UploadIztempCallback, so both
                 ' must change together.
-                Select Case System.IO.Path.GetExtension(Docs(0).ToString)
+                Select Case LCase(System.IO.Path.GetExtension(Docs(0).ToString))
                     Case ".doc", ".docx"
                         currView.SetFocusedRowCellValue(col_DOCFLAG, 6)
                     Case ".xls", ".xlsx"
@@ -470,7 +470,7 @@ Partial Public Class NivelacijaForm
         row = GVZag.LocateByValue(0, colRMZ_ID, CInt(zaID))   ' ID
         Dim ekst As String = System.IO.Path.GetExtension(NoviDoc)
         If row >= 0 Then
-            Select Case ekst
+            Select Case LCase(ekst)
                 Case ".doc", ".docx"
                     GVZag.SetRowCellValue(row, col_DOCFLAG, 6)
                 Case ".xls", ".xlsx"
