@@ -121,10 +121,10 @@ Partial Public Class RMNarudzbeKupacaForm
             If Not String.IsNullOrWhiteSpace(Putanja) AndAlso Not Putanja.StartsWith("ERROR:") Then
 
                 Dim delovi() As String = Putanja.Split("|"c)
-                ' The extension match is case-sensitive, so ".PDF" or ".JPEG" gets the generic
+                ' The extension is matched in lower case, so ".PDF" counts as ".pdf"; ".jpeg" gets the generic
                 ' flag 5. This mapping is repeated in UploadIztempCallback, and both must stay the
                 ' same.
-                Select Case System.IO.Path.GetExtension(delovi(0).ToString)
+                Select Case LCase(System.IO.Path.GetExtension(delovi(0).ToString))
                     Case ".doc", ".docx" : views.SetFocusedRowCellValue(colDOCFLAG, 6)
                     Case ".xls", ".xlsx" : views.SetFocusedRowCellValue(colDOCFLAG, 2)
                     Case ".pdf" : views.SetFocusedRowCellValue(colDOCFLAG, 4)
@@ -176,7 +176,7 @@ Partial Public Class RMNarudzbeKupacaForm
 
             ' This is the same extension-to-flag mapping as in cm_new_Click, so keep both lists
             ' matching.
-            Select Case ext
+            Select Case LCase(ext)
                 Case ".doc", ".docx" : GVZag.SetRowCellValue(rowIndex, colDOCFLAG, 6)
                 Case ".xls", ".xlsx" : GVZag.SetRowCellValue(rowIndex, colDOCFLAG, 2)
                 Case ".pdf" : GVZag.SetRowCellValue(rowIndex, colDOCFLAG, 4)
