@@ -943,7 +943,7 @@ Partial Public Class FaktureForm
 
                 ' The extension-to-DOCFLAG mapping is repeated in UploadIztempCallback, so both
                 ' must change together.
-                Select Case System.IO.Path.GetExtension(Docs(0).ToString)
+                Select Case LCase(System.IO.Path.GetExtension(Docs(0).ToString))
                     Case ".doc", ".docx"
                         currView.SetFocusedRowCellValue(col_DOCFLAG, 6)
                     Case ".xls", ".xlsx"
@@ -1053,7 +1053,7 @@ Partial Public Class FaktureForm
         ' A negative result means the row is not currently in the view, for example after a filter
         ' or reload. In that case the flag and link are not updated here.
         If RedniBroj >= 0 Then
-            Select Case imeDoc
+            Select Case LCase(imeDoc)
                 Case ".doc", ".docx"
                     SourceView1.SetRowCellValue(RedniBroj, col_DOCFLAG, 6)
                 Case ".xls", ".xlsx"
