@@ -269,7 +269,7 @@ Partial Public Class GKKUFKIFForm
                     ' picks the DOCFLAG icon.
                     Dim s As String() = MyName.Split(New [Char]() {"|"c})
 
-                    Select Case IO.Path.GetExtension(s(0).ToString)
+                    Select Case LCase(IO.Path.GetExtension(s(0).ToString))
 
                         Case ".doc", ".docx"
                             view.SetFocusedRowCellValue(colDOCFLAG, DOCFLAGS.WORD)
@@ -315,7 +315,7 @@ Partial Public Class GKKUFKIFForm
 
         If R >= 0 Then
 
-            Select Case strNoviExt
+            Select Case LCase(strNoviExt)
                 Case ".doc", ".docx"
                     GView.SetRowCellValue(R, colDOCFLAG, DOCFLAGS.WORD)
                 Case ".xls", ".xlsx"
