@@ -189,9 +189,9 @@ Partial Public Class KalkulacijeForm
                     ' anything else 5. Zero means no document.
                     Dim broj As String() = DocString.Split("|")
                     Dim imeDoc As String = Path.GetExtension(broj(0).ToString())
-                    ' The match is case-sensitive, so ".PDF" falls to code 5. The same table is
+                    ' The match ignores case, so ".PDF" gets code 4. The same table is
                     ' repeated in UploadIztempCallback, and the two must stay in step.
-                    Select Case imeDoc
+                    Select Case LCase(imeDoc)
                         Case ".doc", ".docx"
                             SourceView.SetFocusedRowCellValue(col_DOCFLAG, 6)
                         Case ".xls", ".xlsx"
@@ -243,7 +243,7 @@ Partial Public Class KalkulacijeForm
         ' A negative result means the row is not currently in the view, for example after a filter
         ' or reload. In that case the flag and link are not updated here.
         If RedniBroj >= 0 Then
-            Select Case imeDoc
+            Select Case LCase(imeDoc)
                 Case ".doc", ".docx"
                     SourceView1.SetRowCellValue(RedniBroj, col_DOCFLAG, 6)
                 Case ".xls", ".xlsx"
