@@ -278,10 +278,10 @@ Partial Public Class OstaliForm
             Dim retVal As String = classDocumentManager.Browse(DOCPARENT.RobnoMaterijalno, xID, xOpisDoc)
             ' Browse returns either text starting with "ERROR:" or pipe-separated fields. The flag
             ' comes from the extension of the first field, so "a/b.pdf|x" gives PDF. The
-            ' comparison is case-sensitive, so ".PDF" lands in Ostalo.
+            ' comparison ignores case, so ".PDF" gives PDF too.
             If Not String.IsNullOrWhiteSpace(retVal) AndAlso Not retVal.StartsWith("ERROR:") Then
                 Dim vec As String() = retVal.Split("|")
-                Select Case System.IO.Path.GetExtension(vec(0).ToString())
+                Select Case LCase(System.IO.Path.GetExtension(vec(0).ToString()))
                     Case ".doc", ".docx"
                         View.SetFocusedRowCellValue(colDOCFLAG, DOCFLAGS.WORD)
                     Case ".xls", ".xlsx"
@@ -328,7 +328,7 @@ Partial Public Class OstaliForm
         Dim xRed As Int32 = GVZag.LocateByValue(0, colRMZ_ID, CInt(zaID))
         Dim xType As String = System.IO.Path.GetExtension(NoviDoc)
         If xRed >= 0 Then
-            Select Case xType
+            Select Case LCase(xType)
                 Case ".doc", ".docx"
                     GVZag.SetRowCellValue(xRed, colDOCFLAG, DOCFLAGS.WORD)
                 Case ".xls", ".xlsx"
