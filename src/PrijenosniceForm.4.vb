@@ -149,7 +149,7 @@ Partial Public Class PrijenosniceForm
         Dim doctype As String = System.IO.Path.GetExtension(clemses(0).ToString)
         ' Flag codes are 6 Word, 2 Excel, 4 PDF, 3 image, 7 archive, 5 other, and 0 none (set on
         ' delete). UploadIztempCallback uses the same mapping, so change both together.
-        Select Case doctype
+        Select Case LCase(doctype)
 
 
             Case ".doc", ".docx"
@@ -221,7 +221,7 @@ Partial Public Class PrijenosniceForm
         ' example after a reload. Then nothing is updated.
         If rFoc >= 0 Then
 
-            Select Case doctype
+            Select Case LCase(doctype)
 
 
                 Case ".doc", ".docx"
