@@ -38,9 +38,9 @@ Partial Public Class RadniNalogForm
         ' stored name. For example, "a.pdf|b.xls" gives flag 4 and stores "a.pdf".
         Dim namesImportiranogDokumenta() As String = NazivImportiranogDokumenta.Split(CChar("|"))
 
-        ' Select Case compares strings with case sensitivity, so ".PDF" or ".JPEG" falls through
+        ' The extension is matched in lower case, so ".PDF" gets flag 4; ".jpeg" falls through
         ' to flag 5.
-        Select Case System.IO.Path.GetExtension(namesImportiranogDokumenta(0).ToString)
+        Select Case LCase(System.IO.Path.GetExtension(namesImportiranogDokumenta(0).ToString))
             Case ".doc", ".docx" : currView.SetFocusedRowCellValue(colDOCFLAG, 6)
             Case ".xls", ".xlsx" : currView.SetFocusedRowCellValue(colDOCFLAG, 2)
             Case ".pdf" : currView.SetFocusedRowCellValue(colDOCFLAG, 4)
@@ -80,7 +80,7 @@ Partial Public Class RadniNalogForm
         Dim Extension As String = System.IO.Path.GetExtension(NoviDoc)
 
         If intID >= 0 Then
-            Select Case Extension
+            Select Case LCase(Extension)
                 ' This extension-to-flag mapping must stay the same as the one in cm_new_Click, so
                 ' both ways of attaching a document produce the same flag.
                 Case ".doc", ".docx" : GVZag.SetRowCellValue(intID, Me.colDOCFLAG, 6)
