@@ -1241,8 +1241,8 @@ Public Class SSDnevniForm
                 myArray = myResult.Split("|"c)
 
                 ' The extension selects the imlDoc index: 2 Excel, 3 image, 4 PDF, 6 Word, 7
-                ' archive, and 5 for anything else. The match is case-sensitive, so ".PDF" gets 5.
-                Select Case IO.Path.GetExtension(myArray(0).ToString)
+                ' archive, and 5 for anything else. The match ignores case, so ".PDF" gets 4.
+                Select Case LCase(IO.Path.GetExtension(myArray(0).ToString))
                     Case ".doc", ".docx"
                         myView.SetFocusedRowCellValue(col_DOCFLAG, 6)
                     Case ".xls", ".xlsx"
@@ -1293,7 +1293,7 @@ Public Class SSDnevniForm
         ' A line not in the current grid is ignored.
         If zaRow < 0 Then Exit Sub  '--Ovo se desi kad iz netemp-a provjerimo status stavke i da to pozove ovaj callback, svejedno okidamo get status proceduru
 
-        Select Case myExtension
+        Select Case LCase(myExtension)
             Case ".doc", ".docx"
                 GView.SetRowCellValue(zaRow, col_DOCFLAG, 6)
             Case ".xls", ".xlsx"
