@@ -246,7 +246,7 @@ Partial Public Class UgovoriODForm
 
     ''' <summary>The icon flag of a document by its extension, as the other document lists set colDOCFLAG: 6 Word, 2 Excel, 4 PDF, 3 image, 7 archive, 5 other.</summary>
     Private Shared Function ZastavicaDokumenta(ByVal dokument As String) As Integer
-        Select Case IO.Path.GetExtension(dokument)
+        Select Case LCase(IO.Path.GetExtension(dokument))
             Case ".doc", ".docx" : Return 6
             Case ".xls", ".xlsx" : Return 2
             Case ".pdf" : Return 4
