@@ -113,9 +113,9 @@ Partial Public Class UgovoriTenderiForm
             ' Only the first path is stored on the header.
             If Not String.IsNullOrWhiteSpace(_sDocUrl) AndAlso Not _sDocUrl.StartsWith("ERROR:") Then
                 Dim _sDocs As String() = _sDocUrl.Split(New Char() {"|"c})
-                ' The extension match is case-sensitive, so ".PDF" falls through to flag 5. This
+                ' The extension is matched in lower case, so ".PDF" gets flag 4. This
                 ' mapping is repeated in UploadIztempCallback and both must stay the same.
-                Select Case IO.Path.GetExtension(_sDocs(0).ToString())
+                Select Case LCase(IO.Path.GetExtension(_sDocs(0).ToString()))
                     Case ".doc", ".docx"
                         MyView.SetFocusedRowCellValue(colDOCFLAG, 6)
                     Case ".xls", ".xlsx"
@@ -167,7 +167,7 @@ Partial Public Class UgovoriTenderiForm
         Dim _ext As String = Path.GetExtension(NoviDoc)
         If RetVal >= 0 Then
             ' Same extension-to-flag mapping as in cm_new_Click.
-            Select Case _ext
+            Select Case LCase(_ext)
                 Case ".doc", ".docx"
                     GVZag.SetRowCellValue(RetVal, colDOCFLAG, 6)
                 Case ".xls", ".xlsx"
