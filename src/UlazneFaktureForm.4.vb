@@ -223,7 +223,7 @@ Partial Public Class UlazneFaktureForm
                 Dim arr() As String = docPat.Split(CChar("|"))
 
                 'u gridu macem tip dokumenta
-                Select Case Path.GetExtension(arr(0).ToString)
+                Select Case LCase(Path.GetExtension(arr(0).ToString))
                     Case ".doc", ".docx"
                         gv.SetFocusedRowCellValue(colDOCFLAG, 6)
                     Case ".xls", ".xlsx"
@@ -269,7 +269,7 @@ Partial Public Class UlazneFaktureForm
 
         If FRH >= 0 Then
             'u gridu macem tip dokumenta
-            Select Case ext
+            Select Case LCase(ext)
                 Case ".doc", ".docx"
                     GView.SetRowCellValue(FRH, colDOCFLAG, 6)
                 Case ".xls", ".xlsx"
