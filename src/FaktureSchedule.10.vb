@@ -658,7 +658,9 @@ Partial Public Class FaktureSchedule
             e.Handled = True
             e.Painter.DrawObject(e.Info)
             Dim rect As Rectangle = e.Bounds
-            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), rect)
+            Using br As New SolidBrush(Color.FromArgb(100, 255, 0, 0))
+                e.Cache.FillRectangle(br, rect)
+            End Using
 
             rect.Height = rect.Height - 1
             rect.Width = rect.Width - 1
@@ -697,7 +699,9 @@ Partial Public Class FaktureSchedule
 
             ' The indicator cell that has no row is painted normally first, then overlaid with red
             ' at alpha 100 out of 255.
-            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), r)
+            Using br As New SolidBrush(Color.FromArgb(100, 255, 0, 0))
+                e.Cache.FillRectangle(br, r)
+            End Using
             ' DrawRectangle covers Width+1 by Height+1 pixels, so both sizes shrink by one to keep
             ' the border inside the cell.
             r.Height = r.Height - 1
