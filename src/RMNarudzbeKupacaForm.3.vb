@@ -713,7 +713,9 @@ Partial Public Class RMNarudzbeKupacaForm
             e.Painter.DrawObject(e.Info)
 
             Dim brushRect As Rectangle = e.Bounds
-            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), brushRect)
+            Using br As New SolidBrush(Color.FromArgb(100, 255, 0, 0))
+                e.Cache.FillRectangle(br, brushRect)
+            End Using
             ' Width and height shrink by 1 so the red outline stays inside the cell. Alpha 100 of
             ' 255 keeps the fill translucent.
             brushRect.Height -= 1
@@ -777,7 +779,9 @@ Partial Public Class RMNarudzbeKupacaForm
             e.Painter.DrawObject(e.Info)
 
             Dim brushRect As Rectangle = e.Bounds
-            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), brushRect)
+            Using br As New SolidBrush(Color.FromArgb(100, 255, 0, 0))
+                e.Cache.FillRectangle(br, brushRect)
+            End Using
             brushRect.Height -= 1
             brushRect.Width -= 1
             e.Cache.DrawRectangle(Pens.Red, brushRect)
