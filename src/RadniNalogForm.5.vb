@@ -468,7 +468,9 @@ Partial Public Class RadniNalogForm
             e.Handled = True
             e.Painter.DrawObject(e.Info)
             Dim rect As Rectangle = e.Bounds
-            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), rect)
+            Using br As New SolidBrush(Color.FromArgb(100, 255, 0, 0))
+                e.Cache.FillRectangle(br, rect)
+            End Using
             ' The rectangle shrinks by 1 so the right and bottom border lines fall inside the
             ' cell.
             rect.Height = rect.Height - 1
