@@ -92,7 +92,9 @@ Partial Public Class RadniNalogForm
             e.Handled = True
             e.Painter.DrawObject(e.Info)
             Dim newRect As Rectangle = e.Bounds
-            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), newRect)
+            Using br As New SolidBrush(Color.FromArgb(100, 255, 0, 0))
+                e.Cache.FillRectangle(br, newRect)
+            End Using
             ' DrawRectangle covers Width+1 by Height+1 pixels, so the size is shrunk by one to
             ' keep the outline inside the indicator bounds.
             newRect.Height = newRect.Height - 1
