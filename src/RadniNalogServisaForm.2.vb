@@ -444,7 +444,9 @@ Partial Public Class RadniNalogServisaForm
 
             ' Default painting runs first, then a red fill with alpha 100 on top of the
             ' InvalidRowHandle indicator cell.
-            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), r)
+            Using br As New SolidBrush(Color.FromArgb(100, 255, 0, 0))
+                e.Cache.FillRectangle(br, r)
+            End Using
             ' DrawRectangle covers width+1 by height+1 pixels, so shrinking by one keeps the
             ' border inside the cell.
             r.Height -= 1
