@@ -164,7 +164,9 @@ Partial Public Class ReversiForm
             e.Handled = True
             e.Painter.DrawObject(e.Info)
             Dim r As Rectangle = e.Bounds
-            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), r)
+            Using br As New SolidBrush(Color.FromArgb(100, 255, 0, 0))
+                e.Cache.FillRectangle(br, r)
+            End Using
             ' The outline is shrunk by one pixel so its right and bottom edges fall inside the
             ' bounds.
             r.Height -= 1
@@ -199,7 +201,9 @@ Partial Public Class ReversiForm
             e.Handled = True
             e.Painter.DrawObject(e.Info)
             Dim r As Rectangle = e.Bounds
-            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), r)
+            Using br As New SolidBrush(Color.FromArgb(100, 255, 0, 0))
+                e.Cache.FillRectangle(br, r)
+            End Using
             r.Height -= 1
             r.Width -= 1
             e.Cache.DrawRectangle(Pens.Red, r)
