@@ -304,7 +304,9 @@ Partial Public Class SkladForm
             e.Handled = True
             e.Painter.DrawObject(e.Info)
             Dim rect As Rectangle = e.Bounds
-            e.Cache.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), rect)
+            Using br As New SolidBrush(Color.FromArgb(100, 255, 0, 0))
+                e.Cache.FillRectangle(br, rect)
+            End Using
             rect.Height = rect.Height - 1
             rect.Width = rect.Width - 1
             e.Cache.DrawRectangle(Pens.Red, rect)
