@@ -311,7 +311,9 @@ Partial Public Class UgovoriTenderiForm
 
             Dim myGraphics As System.Drawing.Graphics = e.Graphics
 
-            myGraphics.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), rect)
+            Using br As New SolidBrush(Color.FromArgb(100, 255, 0, 0))
+                myGraphics.FillRectangle(br, rect)
+            End Using
 
             ' DrawRectangle draws one pixel past width and height, so both are reduced by one to
             ' keep the border inside the cell.
@@ -354,7 +356,9 @@ Partial Public Class UgovoriTenderiForm
 
             Dim myGraphics As System.Drawing.Graphics = e.Graphics
 
-            myGraphics.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), rect)
+            Using br As New SolidBrush(Color.FromArgb(100, 255, 0, 0))
+                myGraphics.FillRectangle(br, rect)
+            End Using
 
             rect.Height = rect.Height - 1
             rect.Width = rect.Width - 1
