@@ -183,7 +183,9 @@ Public Class VauceriForm
             e.Handled = True
             e.Painter.DrawObject(e.Info)
             Dim r As Rectangle = e.Bounds
-            e.Graphics.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), r)
+            Using br As New SolidBrush(Color.FromArgb(100, 255, 0, 0))
+                e.Graphics.FillRectangle(br, r)
+            End Using
             r.Height -= 1
             r.Width -= 1
             e.Graphics.DrawRectangle(Pens.Red, r)
@@ -215,7 +217,9 @@ Public Class VauceriForm
             e.Handled = True
             e.Painter.DrawObject(e.Info)
             Dim r As Rectangle = e.Bounds
-            e.Graphics.FillRectangle(New SolidBrush(Color.FromArgb(100, 255, 0, 0)), r)
+            Using br As New SolidBrush(Color.FromArgb(100, 255, 0, 0))
+                e.Graphics.FillRectangle(br, r)
+            End Using
             r.Height -= 1
             r.Width -= 1
             e.Graphics.DrawRectangle(Pens.Red, r)
