@@ -276,6 +276,57 @@ Public Class JobsPodforme3Tests
         End Using
     End Sub
 
+    ' Running the event-log report a second time shows each session once, not appended to the first run's rows.
+    <Fact>
+    Public Sub EventLogReportRunTwiceShowsEachSessionOnce()
+        Using f = GlavnaSLogom("jobspodforme3_Log2", {({"admin", "8:00", "Prijava u Program"}), ({"admin", "9:30", "Odjava iz Programa"})})
+            Dim l = Posao.Otvori(Of EventlogForm)(f, Nothing, f.OsnovniLog)
+            Assert.True(SacekajDok(Function() l.GView.RowCount = 2))
+            Klik(l.btnReport)
+            Dim r = f.MdiChildren.OfType(Of Izvještaj)().Single()
+            Klik(r.btnReport)
+            Klik(r.btnReport)
+            Assert.Equal({90}, CType(r.GControl.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(x) CInt(x("Vrijeme"))))
+            r.Close()
+            Klik(l.btnIzlaz)
+        End Using
+    End Sub
+
+    ' A user whose first entry in the range is a logout (the session began before the range) gets 0 minutes for it,
+    ' not the time since another user's login.
+    <Fact>
+    Public Sub EventLogReportCountsALogoutWithoutItsLoginAsZeroMinutes()
+        Using f = GlavnaSLogom("jobspodforme3_Log3", {({"admin", "8:00", "Prijava u Program"}), ({"admin", "9:30", "Odjava iz Programa"}), ({"marko", "10:45", "Odjava iz Programa"})})
+            Dim l = Posao.Otvori(Of EventlogForm)(f, Nothing, f.OsnovniLog)
+            Assert.True(SacekajDok(Function() l.GView.RowCount = 3))
+            Klik(l.btnReport)
+            Dim r = f.MdiChildren.OfType(Of Izvještaj)().Single()
+            Klik(r.btnReport)
+            Assert.Equal({90, 0}, CType(r.GControl.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(x) CInt(x("Vrijeme"))))
+            r.Close()
+            Klik(l.btnIzlaz)
+        End Using
+    End Sub
+
+    ' Restarts the stand-in server with a log of today's (user, time, event) rows and opens the main window.
+    Private Function GlavnaSLogom(ByVal ime As String, ByVal redovi As String()()) As MainForm
+        Dim t As New DataTable("Log")
+        t.Columns.Add("LOG_ID", GetType(Integer)) : t.Columns.Add("LOG_DATUM_VRIJEME", GetType(Date))
+        t.Columns.Add("LOG_USERID", GetType(String)) : t.Columns.Add("LOG_EVENT", GetType(String))
+        For Each e In redovi
+            t.Rows.Add(t.Rows.Count + 1, Today.Add(TimeSpan.Parse(e(1))), e(0), e(2))
+        Next
+        server.Stop()
+        Dim mapa = IO.Path.Combine(IO.Path.GetTempPath(), ime)
+        IO.Directory.CreateDirectory(IO.Path.Combine(mapa, gFirmaGUID))
+        Dim ds As New DataSet("LogPodaci")
+        ds.Tables.Add(t)
+        ds.WriteXml(IO.Path.Combine(mapa, gFirmaGUID, "Log.xml"), XmlWriteMode.WriteSchema)
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, mapa, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+        Return Glavna()
+    End Function
+
     <Fact>
     Public Sub PomocniDokumentTakesACsvFilesCodesAndQuantitiesAsLinesOnceAFileIsNamed()
         Dim csv = IO.Path.Combine(IO.Path.GetTempPath(), "pomdok3_" & Process.GetCurrentProcess().Id & ".csv")
