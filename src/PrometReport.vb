@@ -63,7 +63,7 @@ Public Class PrometReport
                 Catch exc As Exception
                     GlobalServiceMessage("PrometReport-Dobavljaci", exc.ToString)
                 Finally
-                    service.Close()
+                    If service.State = System.ServiceModel.CommunicationState.Faulted Then service.Abort() Else service.Close()
                 End Try
 
                 txtTitle.Text = LR(516, -1).ToUpper
@@ -86,7 +86,7 @@ Public Class PrometReport
                 Catch exc As Exception
                     GlobalServiceMessage("PrometRerport-Ostali", exc.ToString)
                 Finally
-                    service.Close()
+                    If service.State = System.ServiceModel.CommunicationState.Faulted Then service.Abort() Else service.Close()
                 End Try
                 txtTitle.Text = LR(517, -1).ToUpper
                 txtSubTitle.Text = subTitle
@@ -107,7 +107,7 @@ Public Class PrometReport
                 Catch exc As Exception
                     GlobalServiceMessage("PrometReport-Konta", exc.ToString)
                 Finally
-                    service.Close()
+                    If service.State = System.ServiceModel.CommunicationState.Faulted Then service.Abort() Else service.Close()
                 End Try
                 txtTitle.Text = LR(66, -1).ToUpper
                 txtSubTitle.Text = subTitle
