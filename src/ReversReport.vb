@@ -66,7 +66,7 @@ Public Class ReversReport
         Catch ex As Exception
             MsgBox(ex.ToString)
         Finally
-            _CloudSifrarnici.Close()
+            If _CloudSifrarnici.State = System.ServiceModel.CommunicationState.Faulted Then _CloudSifrarnici.Abort() Else _CloudSifrarnici.Close()
         End Try
     End Sub
 
