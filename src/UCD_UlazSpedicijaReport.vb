@@ -20,7 +20,7 @@ Public Class UCD_UlazSpedicijaReport
         Catch ex As Exception
             vError = ex.Message
         Finally
-            MyCF.Close()
+            If MyCF.State = System.ServiceModel.CommunicationState.Faulted Then MyCF.Abort() Else MyCF.Close()
         End Try
 
         ' On a service failure the title shows the error and no table is loaded, so the report
