@@ -202,9 +202,8 @@ Public Class KnjigaRokovaForm
             idFAZ = 0
         End Try
 
-        ' No focused document, including an empty document grid, leaves the item grid showing the
-        ' previous document's items.
-        If idFAZ <= 0 Then Exit Sub
+        ' No focused document, including an empty document grid, clears the item grid.
+        If idFAZ <= 0 Then GCSTA.DataSource = Nothing : Exit Sub
 
         tblSTA = classROK.PopulateSTA(idFAZ)
 
@@ -502,14 +501,13 @@ Public Class KnjigaRokovaForm
         ' The print engine replaces this placeholder with the current page number and the page
         ' count.
         Dim strana As String = "[Page # of Pages #]"
-        ' Substring(0, 1) needs a surname with at least one character.
-        Dim USER As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim USER As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         If GetFirma.DatumNaDokumentima Then
             ' When dates on documents are enabled, the current date and time are appended after
             ' the initial.
-            USER = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            USER = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            USER = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            USER = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         Dim phf As DevExpress.XtraPrinting.PageHeaderFooter = TryCast(PrintableComponentLink1.PageHeaderFooter, DevExpress.XtraPrinting.PageHeaderFooter)
