@@ -503,6 +503,28 @@ Public Class JobsAlatiTests
     End Sub
 
 
+    ' The FEFO book moved to a month without documents (the invoice is this month's): no document and no line is listed.
+    <Fact>
+    Public Sub FefoBookShowsNoLinesForAMonthWithoutDocuments()
+        Sifre()
+        Dim staro = GL_PRO
+        GL_PRO = 1
+        Try
+            Using f As New MainForm
+                Dim h = f.Handle
+                Faktura(f)
+                Dim k = Pokreni(Of KnjigaRokovaForm)(f, f.rpALATI, f.btnALKnjigaRokova)
+                Assert.Equal(2, k.GVSTA.RowCount)
+                k.cboMjesec.EditValue = (Month(Now) Mod 12 + 1).ToString
+                Assert.Equal(0, k.GVFAZ.RowCount)
+                Assert.Equal(0, k.GVSTA.RowCount)
+                k.Close()
+            End Using
+        Finally
+            GL_PRO = staro
+        End Try
+    End Sub
+
     ' The automatic invoices' template (ALAutoTemplate -> FaktureSchedule) run daily on every weekday: the header opened
     ' again on a new screen shows the schedule as weekly, every week, Monday to Friday (not every day, weekends too).
     <Fact>
