@@ -327,6 +327,40 @@ Public Class JobsPodformeTests
         End Try
     End Sub
 
+    ' The same retail calculation on a line whose VPC (the base) is 0: a retail price typed in warehouse 2's row gives its
+    ' VPC (3, the tax rate 0), with no error.
+    <Fact>
+    Public Sub RetailCalculationTakesATypedPriceOnAZeroBase()
+        RobnoSjeme()
+        Dim staro = {GL_ROBNO, GL_PRO}
+        GL_ROBNO = 1 : GL_PRO = 1
+        Try
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim k = NovaKalkulacija(f)
+                ZatvoriPoruke(Sub() Klik(k.btnNovaStavka))
+                RM("Unesi", k.txtSifraA, "A1")
+                k.ceVPCA.EditValue = 0D
+                Dim greska As Exception = Nothing
+                Dim vpc As Decimal = -1
+                UDijalogu(Of KalkMPForm)(Sub() GetType(KalkulacijeForm).GetMethod("lblMPC_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(k, New Object() {k.layMPC, EventArgs.Empty}),
+                                         Sub(d)
+                                             d.GView.FocusedRowHandle = 0
+                                             greska = Record.Exception(Sub() d.GView.SetRowCellValue(0, d.colKMP_MPC, 3D))
+                                             vpc = CDec(d.GView.GetRowCellValue(0, d.colKMP_VPC))
+                                             Klik(d.btnIzlaz)
+                                         End Sub)
+                Assert.Null(greska)
+                Assert.Equal(3D, vpc)
+                ZatvoriPoruke(Sub() Klik(k.btnOtkaziSta))
+                Sacekaj(10)
+                ZatvoriPoruke(Sub() k.Close())
+            End Using
+        Finally
+            GL_ROBNO = staro(0) : GL_PRO = staro(1)
+        End Try
+    End Sub
+
     ' "Add several lines" with every row ticked at once (the select-all box): each of the two codes comes as a line of 1.
     <Fact>
     Public Sub InvoiceTakesEveryLineTickedAtOnce()
