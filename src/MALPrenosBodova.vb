@@ -46,11 +46,12 @@ Public Class MALPrenosBodova
 
     ''' <summary>Stanje bodova kontakta (StanjeBodova); 0 kad poziv ne uspije.</summary>
     Friend Function Stanje(ByVal KontaktID As Integer) As Decimal
+        Dim ws = Klijent()
         Try
-            Dim ws = Klijent()
             Stanje = ws.StanjeBodova(gFirmaGUID, KontaktID)
             ws.Close()
         Catch ex As Exception
+            ws.Abort()
             GlobalServiceMessage("MALPrenosBodova-StanjeBodova", ex.ToString)
             Return 0
         End Try
@@ -108,12 +109,14 @@ Public Class MALPrenosBodova
         bodoviDT.Rows.Add(-3, myNaKarticu.brojKartice, myNaKarticu.kontaktID, Bodovi, 0, txtNapomena.Text, 3, Korisnik)
 
         Dim webMessage As String = ""
+        Dim ws = Klijent()
         Try
-            Dim ws = Klijent()
             ws.PrenesiBodove(gFirmaGUID, bodoviDT, True, webMessage)
             ws.Close()
         Catch ex As Exception
+            ws.Abort()
             GlobalServiceMessage("MALPrenosBodova-Prenesi", ex.ToString)
+            WarningMessage("Prenos bodova nije uspio!")
             Return False
         End Try
         If Not String.IsNullOrWhiteSpace(webMessage) Then
