@@ -160,6 +160,15 @@ Public Class KontniPlanMapiranjeForm
             ' Reached only after Open succeeded, because every failed Open exits the sub.
             iConnection.Dispose()
 
+            LBExcel.Items.Clear()
+            LBRezultat.Items.Clear()
+            LBBaza.Items.Clear()
+            For Each s In listaBaze
+                LBBaza.Items.Add(s)
+            Next
+            btnSnimi.Enabled = False
+            btnRazduzi.Enabled = False
+            btnMapiraj.Enabled = True
             Dim i As Integer = 0
             For i = 0 To retDS.Tables(0).Columns.Count - 1
                 LBExcel.Items.Add(retDS.Tables(0).Columns(i).ColumnName)
@@ -384,6 +393,8 @@ Public Class KontniPlanMapiranjeForm
             ' A failed call also leaves the form open, so the user can retry.
             GlobalServiceMessage("KontniPlanMapiranjeForm-Snimi", ex.ToString)
             Exit Sub
+        Finally
+            If myProxy.State = CommunicationState.Opened Then myProxy.Close() Else myProxy.Abort()
         End Try
 
         retDS.Dispose()
