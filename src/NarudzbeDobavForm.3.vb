@@ -278,6 +278,7 @@ Partial Public Class NarudzbeDobavForm
                     lbnObrJed.Text = ""
                 End If
                 f.Close()
+                f.Dispose()
             End If
 
         End If
