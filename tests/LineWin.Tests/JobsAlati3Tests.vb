@@ -259,6 +259,32 @@ Public Class JobsAlati3Tests
         End Using
     End Sub
 
+    ' Upis bodova (MALUpisBodova): card 100001 checked, then a card that no member holds typed over it: the points are
+    ' refused as written to no card, and card 100001 gets none.
+    <Fact>
+    Public Sub PointsAreNotWrittenToTheEarlierCardWhenAnUnknownCardIsTyped()
+        JobsKnjizenjeTests.Sifre()
+        classKontakti.QueueKontakti()
+        Assert.True(SacekajDok(Function() classKontakti.cacheKontakti IsNot Nothing AndAlso classKontakti.cacheKontakti.Rows.Count = 1))
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim k = JobsAlatiTests.Pokreni(Of MALPotrosackeKartice)(f, f.rpALATI, f.ALEvsazaCard)
+            Klik(k.btnUpisBodova)
+            Dim u = JobsAlatiTests.Ucitaj(f.MdiChildren.OfType(Of MALUpisBodova)().Single())
+            JobsAlatiTests.Unesi(u.txtNaKarticu, "100001")
+            Sacekaj(5)
+            JobsAlatiTests.Unesi(u.txtNaKarticu, "999999")
+            u.txtNapomena.Text = "Nagrada"
+            u.ceBodovi.EditValue = 50D
+            Assert.Contains("Morate upisati karticu", JobsAlatiTests.TekstoviPoruka(Sub() Klik(u.btnUpis)).Single())
+            u.Close()
+            k.txtSifra.Text = "100001"
+            Klik(k.btnOsvjezi)
+            Assert.Empty(Redovi(k.GControl.DataSource, "MAL_KARTICA", "MAL_BROJBODOVA"))
+            k.Close()
+        End Using
+    End Sub
+
     ' The loyalty club's members (ALProgramVjernosti -> ALEvsazaKorisnici -> MALKorisniciKartica): the seeded member is
     ' listed; a new member (card 100002) is saved and listed after the reload; the first member's points are read (none).
     <Fact>
