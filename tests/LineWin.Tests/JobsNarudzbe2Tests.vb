@@ -148,6 +148,33 @@ Public Class JobsNarudzbe2Tests
         End Using
     End Sub
 
+    ' The header wizard's second basket added to the active consolidated order leaves the list of baskets not yet in an
+    ' order, as the first did when the order was made of it.
+    <Fact>
+    Public Sub BasketAddedToTheActiveOrderLeavesTheListOfBasketsToOrder()
+        JobsUpitiTests.Ucitaj()
+        classNaciniPlacanja.QueueNaciniPlacanja(1)
+        Korpe()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim nar = JobsNarudzbeTests.Dobavljaca(f, f.rpVP, f.btnVPNaruzbeDobavljaca)
+            JobsDokumenti2Tests.KlikStavke(nar.btnNovoZagWizard)
+            Dim w = Otvorena(Of NarudzbeDobavWizardZag)(f)
+            Dim korpe = CType(GetType(NarudzbeDobavWizardZag).GetField("selektiranO", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(w), GridCheckMarkSelection)
+            korpe.SelectRow(0, True)
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(w.btnNovaZbirna)))
+            ZatvoriPoruke(Sub() Otvorena(Of NarudzbeDobavZbirna)(f).Close())
+            Assert.Equal(1, w.GVZag.RowCount)
+            korpe.ClearSelection()
+            korpe.SelectRow(0, True)
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(w.btnDodajUNarudzbu)))
+            Assert.Equal(2, w.GVAktivna.RowCount)
+            Assert.Equal(0, w.GVZag.RowCount)
+            ZatvoriPoruke(Sub() w.Close())
+            ZatvoriPoruke(Sub() nar.Close())
+        End Using
+    End Sub
+
     ' The supplier order's proposing wizards on an order of D1 in warehouse 1, after JobsUpitiTests' receipt from D1 (A1 10,
     ' A2 20) and invoice (A1 4, A2 10): up to the maximum (50) only below the minimum gives A1 44 (stock 6 under 10; A2's
     ' 10 is not under 5); the automatic order without a warehouse is refused, then for 30 days of today's sales at 100 %
