@@ -137,6 +137,26 @@ Public Class JobsPodforme4Tests
     End Sub
 
     <Fact>
+    Public Sub PaymentWaysWarnOfAZingPinWithLetters()
+        Dim folder = gMyDocFolder & gFirmaGUID
+        If IO.Directory.Exists(folder) Then IO.Directory.Delete(folder, True)
+        IO.Directory.CreateDirectory(folder)
+        Using f = JobsHotelTests.Glavna()
+            Dim n = JobsHotelTests.OtvoriStavku(Of NaciniPlacanjaForm)(f, f.rpSIF, f.SIFNaciniPlacanja)
+            Klik(n.btnPostavkeZing)
+            Dim z = JobsAlatiTests.Ucitaj(f.MdiChildren.OfType(Of NacinPlacanjaZingF)().Single())
+            z.txtKorisnickoIme.Text = "kasa1"
+            z.txtPIN.Text = "12a4"
+            ' The PIN is kept as a number: the warning, the window stays and nothing is saved.
+            Assert.Equal(1, ZatvoriPoruke(Sub() Klik(z.btnSnimi)))
+            Assert.False(z.IsDisposed)
+            Assert.False(IO.File.Exists(IO.Path.Combine(folder, "POSZing.xml")))
+            z.Close()
+            n.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub GKJournalChangesTheDescriptionOfTheChosenLinesWithTheirPartner()
         JobsHotelTests.SacekajUcitavanja()
         server.Stop()
