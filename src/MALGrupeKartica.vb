@@ -71,6 +71,7 @@ Public Class MALGrupeKartica
             ds = ws.DajGrupuKartica(gFirmaGUID, GrupaID)
             ws.Close()
         Catch ex As Exception
+            ws.Abort()
             GlobalServiceMessage("MALGrupeKartica-LoadGrupa", ex.ToString)
             Exit Sub
         End Try
