@@ -243,9 +243,11 @@ Partial Public Class NormativiForm
         zagid = GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colNOZ_ID)
         myFazRowIndex = GVZag.FocusedRowHandle
 
-        classServisiRM.DeleteZagNorm(zagid)
         For Each RowIndex In GVZag.GetSelectedRows()
-            dtZag.Rows.Remove(GVZag.GetDataRow(RowIndex))
+            classServisiRM.DeleteZagNorm(GVZag.GetRowCellValue(RowIndex, colNOZ_ID))
+        Next
+        For Each drZag As DataRow In Array.ConvertAll(GVZag.GetSelectedRows(), Function(h As Integer) GVZag.GetDataRow(h))
+            dtZag.Rows.Remove(drZag)
         Next
 
         GCZag.RefreshDataSource()
@@ -314,8 +316,8 @@ Partial Public Class NormativiForm
 
         classServisiRM.DeleteStaNorm(myVariable)
 
-        For Each RowIndex In GVSta.GetSelectedRows()
-            dtSta.Rows.Remove(GVSta.GetDataRow(RowIndex))
+        For Each drSta As DataRow In Array.ConvertAll(GVSta.GetSelectedRows(), Function(h As Integer) GVSta.GetDataRow(h))
+            dtSta.Rows.Remove(drSta)
         Next
 
         GCSta.RefreshDataSource()
@@ -627,12 +629,13 @@ Partial Public Class NormativiForm
             txtSifra2.Text = Sifra
             myArtikalStruktura = classCjenovnik.GetArtikalNameEx(Sifra, 0, True)
             lbnSifra2.Text = myArtikalStruktura.NazivZaLablu
+            lblSifra2.Text = LR(181, -1) ' unos nove sifre
         Else
             txtSifra.Text = Sifra
             myArtikalStruktura = classCjenovnik.GetArtikalNameEx(Sifra, 0, True)
             lbnNaziv.Text = myArtikalStruktura.NazivZaLablu
+            lblSifra.Text = LR(181, -1) ' unos nove sifre
         End If
-        lblSifra.Text = LR(181, -1) ' unos nove sifre
     End Sub
 
 #End Region
