@@ -632,7 +632,7 @@ Public Class EvidencijaSerBrForm
             If vrstaUnosa = 1 Then
                 trenutnaGarancija = ""
                 Dim searchStr As String = ""
-                searchStr = "(CD_SIFRA='" & GVSta.GetFocusedRowCellValue(colRMS_SIFRA) & "')"
+                searchStr = "(CD_SIFRA='" & Convert.ToString(GVSta.GetFocusedRowCellValue(colRMS_SIFRA)).Replace("'", "''") & "')"
                 ' The last matching price-list row wins. Without any match, the article's own
                 ' warranty from the cache is used.
                 fRows = puniCjenovnikDobavljacaDT.Select(searchStr)
