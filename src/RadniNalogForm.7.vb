@@ -59,7 +59,7 @@ Partial Public Class RadniNalogForm
 
         ' A unit code with no name shown means the code was not recognized.
         If String.IsNullOrWhiteSpace(lbnObrJed.Text) And Not String.IsNullOrWhiteSpace(txtObrJed.Text) Then
-            sError = LR(177) & vbNewLine
+            sError = sError & LR(177) & vbNewLine
             sError = sError & " - " & lblObrJed.Text & vbNewLine
             If greskaCont Is Nothing Then greskaCont = txtObrJed
         End If
