@@ -420,10 +420,10 @@ Handles btnSnimiIzgled.ItemClick
             End If
             MS = MS & " - " & lblNaslov.Text & vbNewLine
         End If
-        ' A partner code was typed but the partner label is empty. This assignment replaces any
-        ' message built above. Focus stays on the first missing field, if there is one.
+        ' A partner code was typed but the partner label is empty. This is added to any message
+        ' built above. Focus stays on the first missing field, if there is one.
         If String.IsNullOrWhiteSpace(lbnPartner.Text) And Not String.IsNullOrWhiteSpace(txtPartner.Text) Then
-            MS = LR(177, -1) & vbNewLine
+            MS = MS & LR(177, -1) & vbNewLine
             MS = MS & " - " & lblPartner.Text & vbNewLine
             If fokusControl Is Nothing Then fokusControl = txtPartner
         End If
