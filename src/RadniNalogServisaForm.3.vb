@@ -299,17 +299,17 @@ Partial Public Class RadniNalogServisaForm
         ' A code typed in the box whose name label is still blank did not resolve to a record, and
         ' this is reported with message 177.
         If String.IsNullOrWhiteSpace(lbnNarucilac.Text) And Not String.IsNullOrWhiteSpace(txtNarucilac.Text) Then
-            missingValues = LR(177, -1) & vbNewLine
+            missingValues = missingValues & LR(177, -1) & vbNewLine
             missingValues = missingValues & " - " & lblNarucilac.Text & vbNewLine
             If cEditSetFocus Is Nothing Then cEditSetFocus = txtNarucilac
         End If
         If String.IsNullOrWhiteSpace(lbnServiser.Text) And Not String.IsNullOrWhiteSpace(txtServiser.Text) Then
-            missingValues = LR(177, -1) & vbNewLine
+            missingValues = missingValues & LR(177, -1) & vbNewLine
             missingValues = missingValues & " - " & lblServiser.Text & vbNewLine
             If cEditSetFocus Is Nothing Then cEditSetFocus = txtServiser
         End If
         If String.IsNullOrWhiteSpace(lbnObrJed.Text) And Not String.IsNullOrWhiteSpace(txtObrJed.Text) Then
-            missingValues = LR(177, -1) & vbNewLine
+            missingValues = missingValues & LR(177, -1) & vbNewLine
             missingValues = missingValues & " - " & lblObrJed.Text & vbNewLine
             If cEditSetFocus Is Nothing Then cEditSetFocus = txtObrJed
         End If
