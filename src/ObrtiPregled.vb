@@ -80,7 +80,7 @@ Public Class ObrtiPregled
         Catch ex As Exception
             ErrorMessage = ex.Message
         Finally
-            client.Close()
+            If client.State = ServiceModel.CommunicationState.Faulted Then client.Abort() Else client.Close()
         End Try
 
         If ErrorMessage <> "" Then
@@ -322,7 +322,7 @@ Public Class ObrtiPregled
                 Catch ex As Exception
                     ErrorMessage = ex.Message
                 Finally
-                    client.Close()
+                    If client.State = ServiceModel.CommunicationState.Faulted Then client.Abort() Else client.Close()
                 End Try
 
                 If ErrorMessage <> "" Then
@@ -396,7 +396,7 @@ Public Class ObrtiPregled
                 Catch ex As Exception
                     ErrorMessage = ex.Message
                 Finally
-                    client.Close()
+                    If client.State = ServiceModel.CommunicationState.Faulted Then client.Abort() Else client.Close()
                 End Try
 
                 If ErrorMessage <> "" Then
