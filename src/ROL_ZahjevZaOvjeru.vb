@@ -23,7 +23,7 @@ Public Class ROL_ZahjevZaOvjeru
             GlobalServiceMessage("ROL_ZahjevZaOvjeru", ex.ToString)
             Exit Sub
         Finally
-            Z.Close()
+            If Z.State = ServiceModel.CommunicationState.Faulted Then Z.Abort() Else Z.Close()
         End Try
 
         RmIzvjestaji1.Tables.Clear()
