@@ -757,13 +757,13 @@ Public Class FUCjenovnikForm
             FromPath = OpenFD.FileName
             Dim ds As New DataSet("Artikli")
             SetHourGlass(True)
-            ds.ReadXml(FromPath)
 
             Dim myService As New LineWin.CloudDocumentManager.CloudDocumentManagerClient
             myService.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
             myService.ClientCredentials.UserName.Password = gAutoLoginPassword
             myService.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudDocumentManager"))
             Try
+                ds.ReadXml(FromPath)
                 errMessage = myService.Import_Sifrarnik(gFirmaGUID, 3, ds, False)
                 myService.Close()
                 If Not String.IsNullOrEmpty(errMessage) Then
