@@ -191,6 +191,29 @@ Public Class JobsRMTests
         End Using
     End Sub
 
+    ' A wholesale levelling's new price is its line's VPC too: A2 (VPC 0.85) at a new price of 5 shows VPC 5 and a margin
+    ' of 5 less its purchase price, the margin that the line saves.
+    <Fact>
+    Public Sub NivelacijaWholesaleMarginComesFromTheNewPrice()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim n = Otvori(Of NivelacijaForm)(f, f.rpVP, f.btnVPNivlecijaRS)
+            Ucitana(n)
+            Assert.True(SacekajDok(Function() n.GCZag.DataSource IsNot Nothing))
+            Assert.True(NoviNaServeru(Sub() Klik(n.btnNovoZaglavlje), 2, "A1"))
+            Assert.True(SacekajDok(Function() n.GVSta.RowCount = 1))
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(n.btnNovaStavka)))
+            Assert.Equal(0, Unesi(n.txtSifra, "A2"))
+            n.ceNovaCijena.EditValue = 5D
+            Assert.Equal(0, ZatvoriPoruke(Sub() GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(n.ceNovaCijena, New Object() {New System.ComponentModel.CancelEventArgs()})))
+            Assert.Equal(5D, CDec(n.txtVPC.Text))
+            Assert.Equal(5D - CDec(n.txtNC.Text), CDec(n.txtMarza.Text))
+            ZatvoriPoruke(Sub() Klik(n.btnOtkaziSta))
+            Sacekaj(10)
+            ZatvoriPoruke(Sub() n.Close())
+        End Using
+    End Sub
+
     ' The dialog that has the server make a levelling header: its kind and codes, then Kreiraj.
     Private Shared Function NoviNaServeru(ByVal otvori As Action, ByVal vrsta As Integer, ByVal sifre As String) As Boolean
         Dim napravljen = False
