@@ -297,7 +297,6 @@ Public Class NapomeneForm
         Dim tb As TextBrick = e.Graph.DrawString(Me.Text, Color.Navy, New RectangleF(e.Graph.ClientPageSize.Width \ 4 + 40, 0, e.Graph.ClientPageSize.Width \ 2, 40), BorderSide.None)
         tb.Font = New Font("Tahoma", 14, FontStyle.Bold) : tb.StringFormat = New BrickStringFormat(StringAlignment.Center)
         e.Graph.DrawString(GetFirma.FirmaIme, Color.Black, New RectangleF(0, 0, 150, 25), BorderSide.None).Font = New Font("Tahoma", 8.25, FontStyle.Regular)
-        tb.StringFormat = New BrickStringFormat(StringAlignment.Near)
     End Sub
     Private Sub Snimi()
         Dim s1 As String = ""
