@@ -277,7 +277,6 @@ Public Class RMProdajaArtiklaForm
         reportHeader.Font = New Font("Tahoma", 14, FontStyle.Bold)
         reportHeader.StringFormat = New BrickStringFormat(StringAlignment.Center)
         e.Graph.DrawString(GetFirma.FirmaIme, Color.Black, New RectangleF(0, 0, 150, 25), BorderSide.None).Font = New Font("Tahoma", 8.25, FontStyle.Regular)
-        reportHeader.StringFormat = New BrickStringFormat(StringAlignment.Near)
     End Sub
 
     Private Sub LoadUserSettings()
