@@ -96,6 +96,26 @@ Public Class JobsPlate2Tests
         End Using
     End Sub
 
+    ' The line editor's net label, right-clicked, works the tax out of the net at the line's rate: R2's net 465.75 is what
+    ' 10 % tax leaves of its income 517.50, so the tax stays 51.75 (465.75 x 10 / 90).
+    <Fact>
+    Public Sub LineEditorsNetLabelWorksTheTaxOutOfTheNetAtTheLinesRate()
+        Using f As New MainForm
+            Dim o = ObracunSaOsnovicom(f)
+            Dim stavke = CType(o.GCSta.DataSource, DataTable)
+            o.GVSta.FocusedRowHandle = stavke.Rows.IndexOf(Linija(stavke, "R2"))
+            Klik(o.btnIzmjeniStavku)
+            Dim s = f.MdiChildren.OfType(Of ObracunPlataSingleForm)().Single()
+            GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(s, New Object() {EventArgs.Empty})
+            Assert.Equal(10D, CDec(s.cePorezPosto.EditValue))
+            GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(s.lblNETO, New Object() {New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0)})
+            Assert.Equal("465.75", CDec(s.txtNeto.Text).ToString("0.00", Globalization.CultureInfo.InvariantCulture))
+            Assert.Equal("51.75", CDec(s.txtPorezIznos.Text).ToString("0.00", Globalization.CultureInfo.InvariantCulture))
+            s.Close()
+            o.Close()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub PayrollStatisticsGiveEachLineAndEachBaseOfTheKeptPayroll()
         Using f As New MainForm
