@@ -292,4 +292,27 @@ Public Class JobsBezMenijaTests
         End Using
     End Sub
 
+    ' The same calculator with the employees per required place set to 0: no place is required, so the levy by the average
+    ' wage is 0.
+    <Fact>
+    Public Sub DisabledWorkersLevyRequiresNoPlaceAtZeroEmployeesPerPlace()
+        classPartneri.QueuePartneri(1)
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim o = JobsFUPlaTests.Pokreni(Of ObracunPlataForm)(f, f.rpPLACE, f.btnPlateObracun)
+            Klik(o.btnNovoZaglavlje)
+            o.txtPLZ_GODINA.Text = "2026"
+            o.lookupPLZ_MJESEC.EditValue = 3S
+            Dim brojevi As Decimal() = Nothing
+            Assert.Equal(0, UDijalogu(Of ObracunPlataInvalidi)(Sub() Klik(o.lblPLZ_INVAL_IZNOS),
+                Sub(d)
+                    d.ceSvakih.EditValue = 0D
+                    GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(d.ceSvakih, New Object() {New System.ComponentModel.CancelEventArgs()})
+                    brojevi = {CDec(d.ceBrojInvalidaPotrebih.EditValue), CDec(d.ceIznosNakdnade.EditValue)}
+                End Sub))
+            Assert.Equal({0D, 0D}, brojevi)
+            o.Close()
+        End Using
+    End Sub
+
 End Class
