@@ -167,6 +167,27 @@ Public Class JobsOstaloTests
         End Using
     End Sub
 
+    ' Deleting the only property (answered yes) empties the list and turns its delete button off, so pressing delete again
+    ' does nothing.
+    <Fact>
+    Public Sub HotelObjektiDeletingTheLastPropertyTurnsDeleteOff()
+        Using f = Glavna()
+            Dim o = Otvori(Of ObjektiForm)(f, f.rpHOTEL, f.hotObjekti)
+            Klik(o.btnNovi)
+            o.txtID.Text = "1"
+            o.txtNaziv.Text = "Hotel Jadran"
+            o.cboKonto.EditValue = "10"
+            o.cboKontoMini.EditValue = "11"
+            Klik(o.btnPrintaj)
+            o.GView.FocusedRowHandle = 0
+            Assert.Equal(1, JobsKnjizenjeTests.Odgovori(Sub() Klik(o.btnBrisi)))
+            Assert.Equal(0, o.GView.RowCount)
+            Assert.False(o.btnBrisi.Enabled)
+            Assert.Equal(0, JobsKnjizenjeTests.Odgovori(Sub() Klik(o.btnBrisi)))
+            o.Close()
+        End Using
+    End Sub
+
     ''' <summary>The hotel property the hotel screens work on, saved and chosen through the property list.</summary>
     Friend Shared Sub Hotel(ByVal f As MainForm)
         Dim o = Otvori(Of ObjektiForm)(f, f.rpHOTEL, f.hotObjekti)
