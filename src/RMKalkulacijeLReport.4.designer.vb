@@ -43,6 +43,7 @@ Partial Public Class RMKalkulacijeLReport
                 End If
                 oCloud.Close()
             Catch ex As Exception
+                oCloud.Abort()
                 GlobalServiceMessage("RMKalkulacijeLReport", ex.ToString)
                 Exit Sub
             End Try
@@ -222,7 +223,7 @@ Partial Public Class RMKalkulacijeLReport
         lblIzlazniPDV.Text = LR(1970)
 
         lblKreirao.Text = LR(1226)
-        lblKreirao2.Text = NullToPrazno(ds.Tables(0).Rows(0)("JUZER"))
+        If ds.Tables(0).Rows.Count > 0 Then lblKreirao2.Text = NullToPrazno(ds.Tables(0).Rows(0)("JUZER"))
 
         lblKontrolisao.Text = LR(1227)
 
