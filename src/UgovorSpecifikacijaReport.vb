@@ -47,7 +47,7 @@ Partial Public Class UgovorSpecifikacijaReport
             WarningMessage(ex.ToString)
         Finally
             ' Runs on both success and failure, so the client is closed on every path.
-            ws.Close()
+            If ws.State = System.ServiceModel.CommunicationState.Faulted Then ws.Abort() Else ws.Close()
         End Try
     End Sub
 End Class
