@@ -40,7 +40,7 @@ Public Class  UgovoriASD1032Report
         Catch ex As Exception
             LineWin.modPomocneFunkcije.WarningMessage(ex.ToString)
         Finally
-            proxy.Close()
+            If proxy.State = System.ServiceModel.CommunicationState.Faulted Then proxy.Abort() Else proxy.Close()
         End Try
 
         If gLanguage.ToLower = "hrvatski" Then
