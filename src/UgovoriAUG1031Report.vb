@@ -39,7 +39,7 @@ Public Class UgovoriAUG1031Report
             WarningMessage(ex.ToString)
         Finally
             ' Closes the client whether or not the call failed.
-            bl.Close()
+            If bl.State = System.ServiceModel.CommunicationState.Faulted Then bl.Abort() Else bl.Close()
         End Try
 
         ' Runs after InitializeComponent has set the Bosnian texts these replacements match.
