@@ -115,7 +115,7 @@ Partial Class NapomeneForm
         'btnBrisi
         '
         Me.btnBrisi.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnBrisi.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnBrisi.DialogResult = System.Windows.Forms.DialogResult.None
         Me.btnBrisi.Location = New System.Drawing.Point(676, 439)
         Me.btnBrisi.Name = "btnBrisi"
         Me.btnBrisi.Size = New System.Drawing.Size(96, 32)
