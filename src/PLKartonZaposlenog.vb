@@ -177,9 +177,9 @@ Public Class PLKartonZaposlenog
         If GetFirma.DatumNaDokumentima = True Then
             ' Prints the first name, the surname initial and a period, then the current date and
             ' time when the company setting asks for it.
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            txtUser.Text = GetUser.Ime & " " & Microsoft.VisualBasic.Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            txtUser.Text = GetUser.Ime & " " & Microsoft.VisualBasic.Strings.Left(GetUser.Prezime, 1) & ". "
 
         End If
 
