@@ -103,6 +103,37 @@ Public Class JobsListeRMTests
         End Using
     End Sub
 
+    ' The DL2 specification of a contract printed by a user whose surname is empty: printed, the user line without an initial.
+    <Fact>
+    Public Sub ContractSpecificationDL2PrintsForAUserWithoutASurname()
+        Dim prezime = GetUser.Prezime
+        Using f As New MainForm
+            JobsFUPlaTests.NapraviRadnikaIObrJed(f, "R1", "Markovic", "1", "Uprava")
+            Dim u = JobsFUPlaTests.Pokreni(Of UgovoriODForm)(f, f.rpPLACE, f.btnPLAUgovori)
+            Klik(u.btnNovi)
+            u.txtBroj.Text = "U-1"
+            u.rgVrsta.SelectedIndex = 0
+            u.cboVrstaPosla.EditValue = 1S
+            u.txtPartner.Text = "R1"
+            JobsBezMenija2Tests.NapustiPolje(u.txtPartner)
+            u.txtObrJed.Text = "1"
+            JobsBezMenija2Tests.NapustiPolje(u.txtObrJed)
+            u.ceBruto.EditValue = 1000D
+            JobsBezMenija2Tests.NapustiPolje(u.ceBruto)
+            Klik(u.btnSnimi)
+            u.GView.ClearSelection()
+            u.GView.SelectRow(0)
+            u.GView.FocusedRowHandle = 0
+            Try
+                GetUser.Prezime = ""
+                Assert.Contains("Markovic", JobsBezMenija2Tests.TekstPregleda(Sub() JobsStalnaTests.KlikStavke(u.btnPrintDL2)))
+            Finally
+                GetUser.Prezime = prezime
+            End Try
+            u.Close()
+        End Using
+    End Sub
+
     ''' <summary>The stand-in restarted with wholesale warehouse 1, the user's right on it and the articles A1 Mlijeko, A2 Hljeb,
     ''' A3 Sok with their prices there (the program has no screen for them), read into the program's caches.</summary>
     Private Sub Skladiste()
