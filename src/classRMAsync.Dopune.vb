@@ -16,8 +16,13 @@ Partial Public Class classRMAsync
     ''' <summary>The helper-document headers of a year (PomocniDokumentiForm), realized ones too: handed to the screen and returned.</summary>
     Friend Function PopulateGridZagPomocniDokumenti(Godina As Int16) As DataTable
         Dim myDT As DataTable = classRMZag.PopulateGridZagPomocniDokumenti(0, Godina)
-        _clientApp.Invoke(_callClient, New Object() {myDT, String.Empty})
-        Threading.Thread.Sleep(1)
+        ' A screen closed while loading has no handle left to invoke on.
+        Try
+            _clientApp.Invoke(_callClient, New Object() {myDT, String.Empty})
+            Threading.Thread.Sleep(1)
+        Catch ex As ObjectDisposedException
+        Catch ex As InvalidOperationException
+        End Try
         Return myDT
     End Function
 
