@@ -163,10 +163,13 @@ Public Class classRMAsync : Implements IDisposable
             ' Identical to case 0, so every kind except 42 goes to the norms query.
             Case Else : myDT = classRMZag.PopulateGridNormativiZag(iVrsta)
         End Select
-        ' Unlike PopulateGridZaglavlja, this Invoke has no Try, so a closed screen's exception
-        ' reaches the caller.
-        _clientApp.Invoke(_callClient, New Object() {myDT, String.Empty})
-        Threading.Thread.Sleep(1)       '''''''''' nema ovog va vrtoglavica 
+        ' A screen closed while loading has no handle left to invoke on.
+        Try
+            _clientApp.Invoke(_callClient, New Object() {myDT, String.Empty})
+            Threading.Thread.Sleep(1)       '''''''''' nema ovog va vrtoglavica 
+        Catch ex As ObjectDisposedException
+        Catch ex As InvalidOperationException
+        End Try
     End Sub
 
     Friend Sub PopulateGridStavki(iTip As Int16, ZagID As Integer, ZagID2 As Integer)
@@ -185,11 +188,14 @@ Public Class classRMAsync : Implements IDisposable
         End Select
 
 
-        ' No Try here either, so exceptions from the callback or a disposed screen reach the
-        ' caller.
-        _clientApp.Invoke(_callClient, New Object() {myDt, String.Empty})
-        ' Same short pause as in the other two loaders.
-        Threading.Thread.Sleep(1)       
+        ' A screen closed while loading has no handle left to invoke on.
+        Try
+            _clientApp.Invoke(_callClient, New Object() {myDt, String.Empty})
+            ' Same short pause as in the other two loaders.
+            Threading.Thread.Sleep(1)       
+        Catch ex As ObjectDisposedException
+        Catch ex As InvalidOperationException
+        End Try
 
     End Sub
 
