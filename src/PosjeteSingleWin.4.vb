@@ -281,9 +281,11 @@ Partial Public Class PosjeteSingleWin
                 Exit Function
             End If
         Catch err As WebException
+            PosS.Abort()
             GlobalServiceMessage("PosjeteSingleWin-Snimi", err.ToString())
             Exit Function
         Catch err As Exception
+            PosS.Abort()
             WarningMessage(err.ToString) : Exit Function
         End Try
 
