@@ -258,11 +258,12 @@ Partial Public Class UgovoriODForm
         row("UG_NAZIVPOSLA") = txtNazivPosla.Text.Trim
         row("UG_VRSTAPOSLA") = cboVrstaPosla.EditValue
 
-        ' Returns -1 on failure; the row is then not added, changes are not accepted and the
-        ' window stays in edit mode.
-        myID = classUgovoriOD.Snimi(row, isNew)
+        ' Returns -1 on failure; the row is then not added, an edited row is restored, myID is
+        ' kept and the window stays in edit mode.
+        Dim noviID As Integer = classUgovoriOD.Snimi(row, isNew)
 
-        If Not myID = -1 Then
+        If Not noviID = -1 Then
+            myID = noviID
             If isNew Then
                 DirectCast(GCC.DataSource, DataTable).Rows.Add(row)
 
@@ -281,6 +282,8 @@ Partial Public Class UgovoriODForm
 
             LockBasicWindow(False)
             ButtonsEnabled()
+        ElseIf Not isNew Then
+            row.RejectChanges()
         End If
 
     End Sub
