@@ -294,6 +294,24 @@ Public Class JobsAlati2Tests
         End Using
     End Sub
 
+    ' The policies' list prints for a user whose surname is empty (US_PREZIME blank): the footer shows the first name.
+    <Fact>
+    Public Sub PolicyListPrintsForAUserWithoutSurname()
+        classPolitike.QueuePolitike_Stream(1)
+        Dim prezime = GetUser.Prezime
+        GetUser.Prezime = ""
+        Try
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim p = JobsAlatiTests.Pokreni(Of PolitikeForm)(f, f.rpSIF, f.SIFPoslovnePolitike)
+                Assert.Contains(GetUser.Ime, JobsBezMenija2Tests.TekstPregleda(Sub() Klik(p.btnPrintaj)))
+                Klik(p.btnIzlaz)
+            End Using
+        Finally
+            GetUser.Prezime = prezime
+        End Try
+    End Sub
+
     ' The vouchers (SIFVauceri -> VauceriForm) name their issuer: a voucher of K1 and one of K2 are saved; the reopened
     ' screen lists each with its issuer's name, and the header's editor shows it.
     <Fact>
