@@ -264,12 +264,11 @@ Public Class ALAVRManagerForm
         Dim ReportName = Me.Text
         Dim PoweredBy As String = My.Application.Info.Copyright
         Dim PageField As String = "[Page # of Pages #]"
-        ' Prezime must hold at least one character, or Substring throws.
-        Dim OwnerField As String = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". "
+        Dim OwnerField As String = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". "
         If GetFirma.DatumNaDokumentima = True Then
-            OwnerField = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". " + Now
+            OwnerField = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". " + Now
         Else
-            OwnerField = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". "
+            OwnerField = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". "
         End If
         Dim Footer As DevExpress.XtraPrinting.PageHeaderFooter = TryCast(PrintableComponentLink1.PageHeaderFooter, DevExpress.XtraPrinting.PageHeaderFooter)
         Footer.Header.Content.Clear()
