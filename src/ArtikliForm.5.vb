@@ -374,15 +374,13 @@ Partial Public Class ArtikliForm
         Title = Me.Text
         Dim Copyright As String = My.Application.Info.Copyright
         Dim Pages As String = "[Page # of Pages #]"
-        ' Prezime must hold at least one character, because Substring(0, 1) throws on an empty
-        ' string.
-        Dim User As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim User As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         ' The print time is added after the user's name only when the firm setting asks for a date
         ' on documents.
         If GetFirma.DatumNaDokumentima Then
-            User = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & CStr(Now)
+            User = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & CStr(Now)
         Else
-            User = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            User = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
         Dim phf As PageHeaderFooter = TryCast(PrintableComponent1.PageHeaderFooter, PageHeaderFooter)
         phf.Header.Content.Clear()
