@@ -411,12 +411,11 @@ Public Class ArtikliKategorijeForm
         Dim nazivFormeDavatelja As String = Me.Text
         Dim nazivProgramera As String = My.Application.Info.Copyright
         Dim myNumeracija As String = "[Page # of Pages #]"
-        ' Prezime must have at least one character for Substring(0, 1).
-        Dim myIspisnaLinija As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim myIspisnaLinija As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         If GetFirma.DatumNaDokumentima = True Then
-            myIspisnaLinija = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            myIspisnaLinija = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            myIspisnaLinija = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            myIspisnaLinija = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         Dim pageHeaderFooter = TryCast(PrintableComponent1.PageHeaderFooter, PageHeaderFooter)
