@@ -261,12 +261,12 @@ Public Class BuildMasineSifrarnnik
         Dim myFooterText2 As String = "[Page # of Pages #]"
         ' The footer shows the first name, then the first letter of the surname and a dot. The
         ' current date and time are appended when the company prints dates on documents.
-        Dim myFooterText3 As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim myFooterText3 As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
 
         If GetFirma.DatumNaDokumentima Then
-            myFooterText3 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            myFooterText3 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            myFooterText3 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            myFooterText3 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         Dim myPageHeaderFooter As PageHeaderFooter = TryCast(PrintableComponentLink1.PageHeaderFooter, PageHeaderFooter)
