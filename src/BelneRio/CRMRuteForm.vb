@@ -544,12 +544,11 @@ Public Class CRMRuteForm
         Dim NazivForme As String = Me.Text
         Dim CopyRight As String = My.Application.Info.Copyright
         Dim Page As String = "[Page # of Pages #]"
-        ' GetUser.Prezime must be non-empty, because Substring(0, 1) throws on an empty string.
-        Dim Detail As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim Detail As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         If GetFirma.DatumNaDokumentima Then
-            Detail = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now()
+            Detail = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now()
         Else
-            Detail = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            Detail = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         Dim pHeaderFooter As DevExpress.XtraPrinting.PageHeaderFooter = TryCast(PrintableComponent.PageHeaderFooter, DevExpress.XtraPrinting.PageHeaderFooter)
