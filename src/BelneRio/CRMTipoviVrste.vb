@@ -233,10 +233,9 @@ Public Class CRMTipoviVrste
         Dim MyPagingNaslov As String = "[Page # of Pages #]"
         Dim mypripremio As String = ""
 
-        ' Prezime must be at least one character, or Substring throws.
-        mypripremio = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        mypripremio = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         ' The print date is added only when the company has DatumNaDokumentima set.
-        If GetFirma.DatumNaDokumentima Then mypripremio = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now Else mypripremio = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        If GetFirma.DatumNaDokumentima Then mypripremio = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now Else mypripremio = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
 
         Dim pageHF As DevExpress.XtraPrinting.PageHeaderFooter = TryCast(PrintableComponentLink1.PageHeaderFooter, DevExpress.XtraPrinting.PageHeaderFooter)
         'CLEAR PRETHODNO
