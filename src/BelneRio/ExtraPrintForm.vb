@@ -536,13 +536,12 @@ Public Class ExtraPrintForm
         Dim rt As String = ""
         Dim lb As String = My.Application.Info.Copyright
         Dim cb As String = "[Page # of Pages #]"
-        ' Prezime must not be empty, or Substring throws.
-        Dim rb As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim rb As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
 
         If GetFirma.DatumNaDokumentima = True Then
-            rb = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            rb = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            rb = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            rb = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         ' Each content array is left, centre and right. The link is reused on every print, so old
