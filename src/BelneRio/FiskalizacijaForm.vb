@@ -25,12 +25,12 @@ Partial Public Class FiskalizacijaForm
 
         ' The footer user is first name plus surname initial and a dot. When DatumNaDokumentima is
         ' set, the current date and time are appended.
-        Dim myUser As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim myUser As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
 
         If GetFirma.DatumNaDokumentima = True Then
-            myUser = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            myUser = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            myUser = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            myUser = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         Dim phf As PageHeaderFooter = TryCast(PrintableComponentLink1.PageHeaderFooter, PageHeaderFooter)
