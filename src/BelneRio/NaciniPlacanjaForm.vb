@@ -337,12 +337,11 @@ Public Class NaciniPlacanjaForm
         Dim Tekst2 As String = Me.Text
         Dim Tekst3 As String = My.Application.Info.Copyright
         Dim Tekst4 As String = "[Page # of Pages #]"
-        ' Needs a non-empty surname for the initial.
-        Dim Tekst5 As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim Tekst5 As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         If (GetFirma.DatumNaDokumentima = True) Then
-            Tekst5 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            Tekst5 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            Tekst5 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            Tekst5 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         Dim header As PageHeaderFooter = TryCast(PrintableComponent1.PageHeaderFooter, PageHeaderFooter)
