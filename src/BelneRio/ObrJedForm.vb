@@ -408,12 +408,11 @@ Public Class ObrJedForm
         subTit = Me.Text
         footer = My.Application.Info.Copyright
         pageString = "[Page # of Pages #]"
-        ' Prezime must not be empty, or Substring throws.
-        author = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        author = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         If GetFirma.DatumNaDokumentima Then
-            author = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            author = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            author = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            author = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         Dim phf As PageHeaderFooter = TryCast(PrintableComponent1.PageHeaderFooter, PageHeaderFooter)
