@@ -403,14 +403,12 @@ Public Class RMKontrolaCijenaForm
         Dim reportCustomSubtitle As String = ""
         Dim reportFooter As String = My.Application.Info.Copyright
         Dim reportPage As String = "[Page # of Pages #]"
-        ' Needs a surname of at least one character, because Substring(0, 1) throws on an empty
-        ' string.
-        Dim reportDateUser As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim reportDateUser As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         ' The print time is added only when the company enables dates on documents.
         If GetFirma.DatumNaDokumentima = True Then
-            reportDateUser = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now()
+            reportDateUser = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now()
         Else
-            reportDateUser = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            reportDateUser = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         ' Get the Report's Page Header/Footer
