@@ -293,9 +293,9 @@ Partial Public Class RMNarucenoIsporucenoReport
         If GetFirma.DatumNaDokumentima Then
             ' The current date and time are appended only when the company setting asks for dates
             ' on documents.
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
     End Sub
