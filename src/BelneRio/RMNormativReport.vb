@@ -158,9 +158,9 @@ Public Class RMNormativReport
         txtCopyRight.Text = My.Application.Info.Copyright.ToString
         ' The print time is appended only when the company setting asks for it.
         If GetFirma().DatumNaDokumentima() = True Then
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
     End Sub
 
