@@ -348,17 +348,16 @@ Public Class RatesForm
         Dim MyHeader2 As String = ""
         Dim MyFooter0 As String = My.Application.Info.Copyright
         Dim MyFooter1 As String = "[Page # of Pages #]"
-        ' Prezime must have at least one character for Substring(0, 1).
-        Dim MyFooter2 As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim MyFooter2 As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         '---------------------------------------------
         Dim view As ColumnView = CType(GCTipKat.FocusedView, ColumnView)                                  ' get focused tip
         Dim mySobaTip As String = CType(view.GetRowCellValue(view.FocusedRowHandle, col_TIP), String)
         MyHeader1 = LR(2692, -1) & " - " & mySobaTip
         ' DatumNaDokumentima adds the current date and time after the user's name.
         If GetFirma.DatumNaDokumentima Then
-            MyFooter2 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & CStr(Now)
+            MyFooter2 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & CStr(Now)
         Else
-            MyFooter2 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            MyFooter2 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
         With TryCast(PrintableComponentLink1.PageHeaderFooter, DevExpress.XtraPrinting.PageHeaderFooter)     ' Clear default contents.
             .Header.Content.Clear()
