@@ -294,13 +294,12 @@ Public Class RealObjektiForm
         naslov4 = My.Application.Info.Copyright
         naslov5 = "[Page # of Pages #]"
 
-        ' Substring(0, 1) needs a non-empty surname; the footer shows the first name and the
-        ' surname initial.
-        Dim myKorisnik As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        ' The footer shows the first name and the surname initial.
+        Dim myKorisnik As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         If GetFirma.DatumNaDokumentima = True Then
-            myKorisnik = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            myKorisnik = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            myKorisnik = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            myKorisnik = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         Dim objLink As DevExpress.XtraPrinting.PageHeaderFooter = TryCast(PrintableComponentLink1.PageHeaderFooter, DevExpress.XtraPrinting.PageHeaderFooter)
