@@ -227,14 +227,13 @@ Public Class RealReportForm
         Dim Pomocni_Org As String = ""  'treci red
         Dim Copyright As String = My.Application.Info.Copyright 'Donji lijevi ugao
         Dim strNumbering As String = "[Page # of Pages #]" 'Donji sredni ugao
-        ' Substring(0, 1) needs Prezime to have at least one character, or it throws.
-        Dim Pomocni_User As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " 'Donji desni ugao
+        Dim Pomocni_User As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " 'Donji desni ugao
 
         Pomocni_Rep = Text
         If GetFirma.DatumNaDokumentima = True Then
-            Pomocni_User = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            Pomocni_User = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            Pomocni_User = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            Pomocni_User = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         ' Get the PageHeaderFooter.
