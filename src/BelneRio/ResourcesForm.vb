@@ -1159,12 +1159,11 @@ Public Class ResourcesForm
         ' page footer 2 (Paginacija)
         Dim FooterContentRow2 As String = "[Page # of Pages #]"
         ' page footer 3 (Vrijeme, Korisnik)
-        Dim FooterContentRow3 As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim FooterContentRow3 As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         If GetFirma.DatumNaDokumentima Then
-            ' Prezime must not be empty, or Substring(0, 1) throws.
-            FooterContentRow3 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            FooterContentRow3 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            FooterContentRow3 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            FooterContentRow3 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         ' Header and footer contents are cleared first, so repeated prints do not pile up rows.
