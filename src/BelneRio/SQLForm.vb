@@ -1039,8 +1039,7 @@ Public Class SQLForm
         ' A placeholder that DevExpress replaces with page numbers.
         Dim myPart5 As String = "[Page # of Pages #]"
 
-        ' The surname must not be empty, because its first letter is taken.
-        Dim MySign As String = GetUser().Ime + " " + GetUser().Prezime.Substring(0, 1) + ". "
+        Dim MySign As String = GetUser().Ime + " " + Strings.Left(GetUser().Prezime, 1) + ". "
 
         If txt1.Visible Then myPart3 = txt1.Text
         If txt2.Visible Then myPart3 = myPart3 + "-" + txt2.Text
@@ -1050,9 +1049,9 @@ Public Class SQLForm
         If txt6.Visible Then myPart3 = myPart3 + "-" + txt6.Text
 
         If GetFirma().DatumNaDokumentima Then
-            MySign = GetUser().Ime + " " + GetUser().Prezime.Substring(0, 1) + ". " + CStr(Now)
+            MySign = GetUser().Ime + " " + Strings.Left(GetUser().Prezime, 1) + ". " + CStr(Now)
         Else
-            MySign = GetUser().Ime + " " + GetUser().Prezime.Substring(0, 1) + ". "
+            MySign = GetUser().Ime + " " + Strings.Left(GetUser().Prezime, 1) + ". "
         End If
         Dim myPageHeaderFooterBase As DevExpress.XtraPrinting.PageHeaderFooter = TryCast(PrintableComponentLink1.PageHeaderFooter, DevExpress.XtraPrinting.PageHeaderFooter)
         ' The header and footer are cleared first so repeated prints do not add the same text
