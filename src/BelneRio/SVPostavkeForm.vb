@@ -335,12 +335,11 @@ Public Class SVPostavkeForm
         'FOOTER
         Dim sFooter1 As String = My.Application.Info.Copyright
         Dim sFooter2 As String = "[Page # of Pages #]"
-        ' GetUser.Prezime must not be empty, because Substring(0, 1) throws on an empty string.
-        Dim sFooter3 As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim sFooter3 As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         If GetFirma.DatumNaDokumentima Then
-            sFooter3 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            sFooter3 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            sFooter3 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            sFooter3 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         'REPORT CREATE
