@@ -80,10 +80,9 @@ Public Class TKUReport
         Me.txtMojaFirma.Text = LineWin.modMain.GetFirma.FirmaIme
         Me.txtCopyRight.Text = My.Application.Info.Copyright
         If modMain.GetFirma.DatumNaDokumentima Then
-            ' Prezime must hold at least one character.
-            Me.txtUser.Text = modMain.GetUser.Ime + " " + modMain.GetUser.Prezime.Substring(0, 1) + ". " + CStr(Now)
+            Me.txtUser.Text = modMain.GetUser.Ime + " " + Strings.Left(modMain.GetUser.Prezime, 1) + ". " + CStr(Now)
         Else
-            Me.txtUser.Text = modMain.GetUser.Ime + " " + modMain.GetUser.Prezime.Substring(0, 1) + ". "
+            Me.txtUser.Text = modMain.GetUser.Ime + " " + Strings.Left(modMain.GetUser.Prezime, 1) + ". "
         End If
     End Sub
 
