@@ -159,9 +159,9 @@ Public Class UtroseniMaterijalPRO
         Dim F3 As String = ""
 
         If GetFirma.DatumNaDokumentima = True Then
-            F3 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            F3 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            F3 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            F3 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
 
