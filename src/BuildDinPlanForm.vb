@@ -172,7 +172,7 @@ Public Class BuildDinPlanForm
         Dim Header2 As String = LR(109, -1) : Dim Header3 As String = ""
         Dim LijeviDownFotter As String = My.Application.Info.Copyright
         Dim SredisnjiDownFotter As String = "[Page # of Pages #]"
-        Dim DesniDownFotter As String = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". "
+        Dim DesniDownFotter As String = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". "
 
         PrintableComponentLink1.PaperKind = System.Drawing.Printing.PaperKind.A4
         PrintableComponentLink1.Margins.Top = 40
@@ -181,9 +181,9 @@ Public Class BuildDinPlanForm
         PrintableComponentLink1.Margins.Right = 40
 
         If GetFirma().DatumNaDokumentima = True Then
-            DesniDownFotter = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". " & Now()
+            DesniDownFotter = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". " & Now()
         Else
-            DesniDownFotter = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". "
+            DesniDownFotter = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". "
         End If
 
         Dim PageHF As DevExpress.XtraPrinting.PageHeaderFooter = TryCast(PrintableComponentLink1.PageHeaderFooter, DevExpress.XtraPrinting.PageHeaderFooter)
