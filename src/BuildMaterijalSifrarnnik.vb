@@ -237,11 +237,11 @@ Public Class BuildMaterijalSifrarnnik
 
         Dim PrintYear As String = My.Application.Info.Copyright
         Dim numberOfPagesSTR As String = "[Page # of Pages #]"
-        Dim PrintUser As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim PrintUser As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         If GetFirma.DatumNaDokumentima Then
-            PrintUser = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            PrintUser = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            PrintUser = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            PrintUser = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         Dim ph As PageHeaderFooter
