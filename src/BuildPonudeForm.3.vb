@@ -569,15 +569,14 @@ Partial Public Class BuildPonudeForm
         ' each page.
         Dim lf2 As String = "[Page # of Pages #]"
 
-        ' Builds the first name plus the surname initial and a period; Prezime must have at least
-        ' one character or Substring throws.
-        Dim lf3 As String = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". "
+        ' Builds the first name plus the surname initial and a period.
+        Dim lf3 As String = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". "
         ' The current date and time are appended only when the company option for dates on
         ' documents is on.
         If Not GetFirma.DatumNaDokumentima Then
-            lf3 = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". "
+            lf3 = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". "
         Else
-            lf3 = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". " + CStr(Now)
+            lf3 = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". " + CStr(Now)
         End If
 
         Dim pageHF As PageHeaderFooter = TryCast(pcRadAll.PageHeaderFooter, PageHeaderFooter)
