@@ -39,14 +39,13 @@ Partial Public Class BuildPonudeForm
         Footer2 = "[Page # of Pages #]"
         Dim printedby As String
         ' This value is always overwritten by one of the branches below. The format is first name,
-        ' a space, the first letter of the surname and ". ". An empty surname makes Substring
-        ' throw.
-        printedby = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". "
+        ' a space, the first letter of the surname and ". ".
+        printedby = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". "
         If GetFirma.DatumNaDokumentima = True Then
             ' Now is appended as text in the current culture's date and time format.
-            printedby = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". " & Now
+            printedby = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". " & Now
         Else
-            printedby = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". "
+            printedby = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". "
         End If
         hf = TryCast(pcMaterijalAll.PageHeaderFooter, DevExpress.XtraPrinting.PageHeaderFooter)
         ' The link is reused on every click and AddRange appends, so without clearing, headers and
@@ -90,11 +89,11 @@ Partial Public Class BuildPonudeForm
         Footer1 = My.Application.Info.Copyright
         Footer2 = "[Page # of Pages #]"
         Dim printedby As String
-        printedby = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". "
+        printedby = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". "
         If GetFirma.DatumNaDokumentima = True Then
-            printedby = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". " & Now
+            printedby = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". " & Now
         Else
-            printedby = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". "
+            printedby = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". "
         End If
         hf = TryCast(pcMasAll.PageHeaderFooter, DevExpress.XtraPrinting.PageHeaderFooter)
         hf.Header.Content.Clear()
@@ -139,11 +138,11 @@ Partial Public Class BuildPonudeForm
         Footer1 = My.Application.Info.Copyright
         Footer2 = "[Page # of Pages #]"
         Dim printedby As String
-        printedby = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". "
+        printedby = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". "
         If GetFirma.DatumNaDokumentima = True Then
-            printedby = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". " & Now
+            printedby = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". " & Now
         Else
-            printedby = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". "
+            printedby = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". "
         End If
         hf = TryCast(pcRadAll.PageHeaderFooter, DevExpress.XtraPrinting.PageHeaderFooter)
         hf.Header.Content.Clear()
@@ -183,11 +182,11 @@ Partial Public Class BuildPonudeForm
         Footer1 = My.Application.Info.Copyright
         Footer2 = "[Page # of Pages #]"
         Dim printedby As String
-        printedby = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". "
+        printedby = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". "
         If GetFirma.DatumNaDokumentima = True Then
-            printedby = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". " & Now
+            printedby = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". " & Now
         Else
-            printedby = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". "
+            printedby = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". "
         End If
         hf = TryCast(pcMaterijalAll.PageHeaderFooter, DevExpress.XtraPrinting.PageHeaderFooter)
         hf.Header.Content.Clear()
@@ -227,11 +226,11 @@ Partial Public Class BuildPonudeForm
         Footer1 = My.Application.Info.Copyright
         Footer2 = "[Page # of Pages #]"
         Dim printedby As String
-        printedby = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". "
+        printedby = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". "
         If GetFirma.DatumNaDokumentima = True Then
-            printedby = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". " & Now
+            printedby = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". " & Now
         Else
-            printedby = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". "
+            printedby = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". "
         End If
         hf = TryCast(pcMasAll.PageHeaderFooter, DevExpress.XtraPrinting.PageHeaderFooter)
         hf.Header.Content.Clear()
