@@ -290,13 +290,12 @@ Public Class CRMBAForm
         Dim Footer1 As String = My.Application.Info.Copyright
         ' Page-number placeholder that the printing system fills in on each page.
         Dim Footer2 As String = "[Page # of Pages #]"
-        ' Substring(0, 1) throws if the user's surname is empty.
-        Dim Footer3 As String = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". "
+        Dim Footer3 As String = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". "
 
         If GetFirma().DatumNaDokumentima = True Then
-            Footer3 = GetUser().Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            Footer3 = GetUser().Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            Footer3 = GetUser().Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            Footer3 = GetUser().Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         Dim hf As DevExpress.XtraPrinting.PageHeaderFooter = TryCast(Me.PrintableComponentLink1.PageHeaderFooter, DevExpress.XtraPrinting.PageHeaderFooter)
