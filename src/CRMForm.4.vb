@@ -290,15 +290,13 @@ Partial Public Class CRMForm
         v3 = ""
         v4 = My.Application.Info.Copyright
         v5 = "[Page # of Pages #]"
-        ' Substring(0, 1) requires a non-empty surname. An empty one throws
-        ' ArgumentOutOfRangeException.
-        Dim v6 As String = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". "
+        Dim v6 As String = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". "
 
         If GetFirma.DatumNaDokumentima = True Then
             ' Now is turned into text with the current culture's date format.
-            v6 = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". " + Now
+            v6 = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". " + Now
         Else
-            v6 = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". "
+            v6 = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". "
         End If
 
         Dim header As PageHeaderFooter = TryCast(PCL_Partneri.PageHeaderFooter, PageHeaderFooter)
@@ -528,12 +526,12 @@ Partial Public Class CRMForm
         v3 = ""
         v4 = My.Application.Info.Copyright
         v5 = "[Page # of Pages #]"
-        Dim v6 As String = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". "
+        Dim v6 As String = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". "
 
         If GetFirma.DatumNaDokumentima = True Then
-            v6 = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". " + Now
+            v6 = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". " + Now
         Else
-            v6 = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". "
+            v6 = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". "
         End If
 
         Dim header As PageHeaderFooter = TryCast(PCL_Tasks.PageHeaderFooter, PageHeaderFooter)
