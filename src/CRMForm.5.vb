@@ -95,15 +95,15 @@ Partial Public Class CRMForm
         Dim sHeader3 As String = LR(2995, -1)
         Dim sFooter1 = My.Application.Info.Copyright
         Dim sFooter2 As String = "[Page # of Pages #]"
-        ' The footer shows the first name and surname initial, so Prezime must not be empty.
-        Dim sFooter3 As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        ' The footer shows the first name and surname initial.
+        Dim sFooter3 As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
 
         ' The print date and time are appended only when the company setting asks for dates on
         ' documents.
         If GetFirma.DatumNaDokumentima Then
-            sFooter3 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            sFooter3 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            sFooter3 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            sFooter3 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         Dim pageHF As DevExpress.XtraPrinting.PageHeaderFooter = TryCast(PCL_Journal.PageHeaderFooter, DevExpress.XtraPrinting.PageHeaderFooter)
@@ -175,12 +175,12 @@ Partial Public Class CRMForm
         Dim sHeader3 As String = LR(289, -1)
         Dim sFooter1 = My.Application.Info.Copyright
         Dim sFooter2 As String = "[Page # of Pages #]"
-        Dim sFooter3 As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim sFooter3 As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
 
         If GetFirma.DatumNaDokumentima Then
-            sFooter3 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            sFooter3 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            sFooter3 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            sFooter3 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         Dim pageHF As DevExpress.XtraPrinting.PageHeaderFooter = TryCast(PCL_Kontakti.PageHeaderFooter, DevExpress.XtraPrinting.PageHeaderFooter)
