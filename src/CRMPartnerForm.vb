@@ -72,12 +72,11 @@ Public Class CRMPartnerForm
             Dim myTitle3 As String = txtSifra.Text & " " & lbnSifra.Text
             Dim myTopTrack As String = My.Application.Info.Copyright
             Dim myMiddleTrack As String = "[Page # of Pages #]"
-            ' Needs a non-empty surname, because Substring(0, 1) throws on an empty string.
-            Dim myBottomTrack As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            Dim myBottomTrack As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
             If GetFirma.DatumNaDokumentima = True Then
-                myBottomTrack = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+                myBottomTrack = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
             Else
-                myBottomTrack = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+                myBottomTrack = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
             End If
 
             ' Header and footer content is cleared first so that repeated prints do not pile up
