@@ -593,13 +593,12 @@ Public Class CRMVitrineForm
         Dim myTitle As String = Me.Text
         Dim copyright As String = My.Application.Info.Copyright
         Dim pcInfo As String = "[Page # of Pages #]"
-        ' Needs a non-empty surname; Substring(0, 1) throws on an empty one.
-        Dim userInfoDate As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim userInfoDate As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
 
         If GetFirma.DatumNaDokumentima = True Then
-            userInfoDate = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            userInfoDate = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            userInfoDate = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            userInfoDate = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         Dim pageHF As PageHeaderFooter = TryCast(PrintableComponent.PageHeaderFooter, PageHeaderFooter)
