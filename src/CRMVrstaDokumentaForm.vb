@@ -209,14 +209,13 @@ Public Class CRMVrstaDokumentaForm
             Dim footer1 As String = My.Application.Info.Copyright
             ' DevExpress replaces this placeholder with the page number and page count.
             Dim footer2 As String = "[Page # of Pages #]"
-            ' Surname must have at least one character, or Substring throws.
-            Dim footer3 As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            Dim footer3 As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
             ' The current date and time are added only when the firm setting asks for a date on
             ' documents.
             If GetFirma.DatumNaDokumentima Then
-                footer3 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+                footer3 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
             Else
-                footer3 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+                footer3 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
             End If
 
             Dim pageHF As PageHeaderFooter = TryCast(PrintableComponentLink1.PageHeaderFooter, PageHeaderFooter)
