@@ -410,13 +410,12 @@ Public Class CarinskeTarifeForm
 
 		Dim FooterText As String = My.Application.Info.Copyright
 		Dim PageText As String = "[Page # of Pages #]"
-		' Prezime must be non-empty; Substring(0, 1) throws on an empty string.
-		Dim UserText As String = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". "
+		Dim UserText As String = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". "
 
 		If GetFirma.DatumNaDokumentima Then
-			UserText = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". " + CStr(Now)
+			UserText = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". " + CStr(Now)
 		Else
-			UserText = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". "
+			UserText = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". "
 		End If
 
 		Dim hf As DevExpress.XtraPrinting.PageHeaderFooter = TryCast(PrintableComponent1.PageHeaderFooter, DevExpress.XtraPrinting.PageHeaderFooter)
