@@ -179,12 +179,11 @@ Partial Public Class CjenovnikForm
         Dim NaslovForme As String = Text
         Dim DesnoFooter As String = My.Application.Info.Copyright
         Dim LijevoFooter As String = "[Page # of Pages #]"
-        ' Prezime must have at least one character, or Substring throws.
-        Dim SredinaFooter As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim SredinaFooter As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         If GetFirma.DatumNaDokumentima = True Then
-            SredinaFooter = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now()
+            SredinaFooter = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now()
         Else
-            SredinaFooter = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            SredinaFooter = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
         Dim hf As DevExpress.XtraPrinting.PageHeaderFooter = TryCast(PrintableComponent1.PageHeaderFooter, DevExpress.XtraPrinting.PageHeaderFooter)
         hf.Header.Content.Clear()
