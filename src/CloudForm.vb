@@ -206,12 +206,12 @@ Public Class CloudForm
         Dim HeaderDesni As String = ""
         Dim FooterLijevo As String = My.Application.Info.Copyright
         Dim FooterCentralni As String = "[Page # of Pages #]" '"Stranica 1 od 1"
-        Dim FooterDesni As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim FooterDesni As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
 
         If GetFirma.DatumNaDokumentima = True Then
-            FooterDesni = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now()
+            FooterDesni = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now()
         Else
-            FooterDesni = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            FooterDesni = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         Dim pageHF As PageHeaderFooter = TryCast(PrintableComponentLink1.PageHeaderFooter, PageHeaderFooter)
