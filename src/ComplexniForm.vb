@@ -477,13 +477,13 @@ Public Class ComplexniForm
 		Dim tbl As String = ""
 		Dim Header3 As String = My.Application.Info.Copyright
 		Dim Footer1 As String = "[Page # of Pages #]"
-		Dim Footer2 As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+		Dim Footer2 As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
 		Dim sRez As String = CStr(DirectCast(GCArtikal.FocusedView, ColumnView).GetRowCellValue(DirectCast(GCArtikal.FocusedView, ColumnView).FocusedRowHandle, col_ART_NAZIV))
 		Header2 = LR(2692, -1) & " - " & sRez
 		If GetFirma.DatumNaDokumentima = True Then
-			Footer2 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & CStr(Now)
+			Footer2 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & CStr(Now)
 		Else
-			Footer2 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+			Footer2 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
 		End If
 		Dim TabHeader As PageHeaderFooter = TryCast(PrintableComponentLink1.PageHeaderFooter, PageHeaderFooter)
 		TabHeader.Header.Content.Clear()
