@@ -85,12 +85,11 @@ Public Class DospPotDokForm
         Dim rptSubTitle As String = txtKupac.Text
         Dim copyrightInfo As String = My.Application.Info.Copyright
         Dim pagingInfo As String = "[Page # of Pages #]"
-        ' The initial needs a non-empty surname.
-        Dim TS As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim TS As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         If GetFirma.DatumNaDokumentima = True Then
-            TS = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            TS = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            TS = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            TS = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         Dim ph As PageHeaderFooter = TryCast(PrintableComponentLink1.PageHeaderFooter, PageHeaderFooter)
