@@ -197,12 +197,12 @@ Public Class EventlogForm
         Dim vLinija3 As String = ""
         Dim vFooter1 As String = My.Application.Info.Copyright
         Dim vFooter2 As String = "[Page # of Pages #]"
-        Dim vFooter3 As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim vFooter3 As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
 
         If GetFirma.DatumNaDokumentima = True Then
-            vFooter3 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            vFooter3 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            vFooter3 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            vFooter3 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         Dim vfooterH As DevExpress.XtraPrinting.PageHeaderFooter = TryCast(PrintableComponent11.PageHeaderFooter, DevExpress.XtraPrinting.PageHeaderFooter)
