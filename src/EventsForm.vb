@@ -291,13 +291,13 @@ Public Class EventsForm
         Dim FooterStrLeft As String = My.Application.Info.Copyright
         Dim FooterStrCenter As String = "[Page # of Pages #]"
         ' The footer shows the first name, then the first letter of the surname followed by a dot.
-        Dim FooterStrRight As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim FooterStrRight As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
 
         ' The print time is added only when the company setting asks for dates on documents.
         If GetFirma.DatumNaDokumentima Then
-            FooterStrRight = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now()
+            FooterStrRight = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now()
         Else
-            FooterStrRight = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            FooterStrRight = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         With TryCast(PrintableComponentLink1.PageHeaderFooter, PageHeaderFooter)
