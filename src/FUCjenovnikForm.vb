@@ -583,12 +583,12 @@ Public Class FUCjenovnikForm
         Dim HeaderNazivIzvjestaja As String = LR(1539, -1)
         Dim naslovLibre As String = My.Application.Info.Copyright
         Dim paginacija As String = "[Page # of Pages #]"
-        Dim korisnikDokumenta As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim korisnikDokumenta As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
 
         If GetFirma.DatumNaDokumentima Then
-            korisnikDokumenta = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now()
+            korisnikDokumenta = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now()
         Else
-            korisnikDokumenta = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            korisnikDokumenta = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         With TryCast(PrintableComponentLink1.PageHeaderFooter, PageHeaderFooter)
