@@ -103,13 +103,13 @@ Public Class FakturePonude_v1_v2
         Dim SubHead2 As String = ""
         Dim Footer As String = My.Application.Info.Copyright
         Dim PageInfo As String = "[Page # of Pages #]"
-        Dim UserInfo As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim UserInfo As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
 
 
         If GetFirma.DatumNaDokumentima Then
-            UserInfo = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now()
+            UserInfo = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now()
         Else
-            UserInfo = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            UserInfo = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         Dim ph As PageHeaderFooter = TryCast(PrintableComponentLink1.PageHeaderFooter, PageHeaderFooter)
