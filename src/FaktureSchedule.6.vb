@@ -223,11 +223,11 @@ Partial Public Class FaktureSchedule
         Dim ReportName As String = LR(109, "Pregled dokumenta")
         Dim ReportFooter As String = My.Application.Info.Copyright
         Dim ReportFooter2 As String = "[Page # of Pages #]"
-        Dim ReportFooter3 As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim ReportFooter3 As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         If GetFirma.DatumNaDokumentima Then
-            ReportFooter3 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            ReportFooter3 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            ReportFooter3 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            ReportFooter3 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
         Dim phf As PageHeaderFooter = TryCast(PrintableComponentLink1.PageHeaderFooter, PageHeaderFooter)
         phf.Header.Content.Clear()
