@@ -54,12 +54,11 @@ Public Class Fisk_PreuzimanjeNaServis_Report
 
         If GetFirma.DatumNaDokumentima Then
 
-            ' Prezime must not be empty for Substring(0, 1).
-            Me.txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now()
+            Me.txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now()
 
         Else
 
-            Me.txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            Me.txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
 
         End If
 
