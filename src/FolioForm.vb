@@ -303,7 +303,7 @@ Public Class FolioForm
         ' The printing system replaces this placeholder with the page number and page count on
         ' each page.
         Dim RedniBrojStrane As String = "[Page # of Pages #]"
-        Dim VrijemeIkorisnik As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim VrijemeIkorisnik As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
 
         Dim AktivanSifrarnik As String = ""
         Dim view As ColumnView = CType(GCC.FocusedView, ColumnView)
@@ -311,9 +311,9 @@ Public Class FolioForm
 
         IzvodRep = Me.Text & " - " & AktivanSifrarnik
         If GetFirma.DatumNaDokumentima = True Then
-            VrijemeIkorisnik = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            VrijemeIkorisnik = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            VrijemeIkorisnik = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            VrijemeIkorisnik = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
 
