@@ -39,9 +39,9 @@ Public Class GKCesijeReport
 
             txtCopyRight.Text = My.Application.Info.Copyright
             If GetFirma.DatumNaDokumentima Then
-                txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now()
+                txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now()
             Else
-                txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+                txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
             End If
         Catch ex As Exception
             Proxy.Abort()
