@@ -379,12 +379,11 @@ Partial Public Class GKKUFKIFForm
 
         Dim mPageNoOfTotal = "[Page # of Pages #]"
 
-        ' Substring(0, 1) throws if the surname is empty.
-        Dim mUser As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim mUser As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         If GetFirma.DatumNaDokumentima Then
-            mUser = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            mUser = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            mUser = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            mUser = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         Dim Footer As DevExpress.XtraPrinting.PageHeaderFooter = TryCast(PrintableComponentLink1.PageHeaderFooter, DevExpress.XtraPrinting.PageHeaderFooter)
