@@ -89,9 +89,9 @@ Public Class GKKamataForm
         Dim FooterTekst2 As String = "[Page # of Pages #]"
         Dim FooterTekst3 As String = ""
         If GetFirma.DatumNaDokumentima Then
-            FooterTekst3 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            FooterTekst3 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            FooterTekst3 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            FooterTekst3 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
         With TryCast(PrintableComponentLink1.PageHeaderFooter, DevExpress.XtraPrinting.PageHeaderFooter)
             .Header.Content.Clear()
