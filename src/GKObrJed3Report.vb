@@ -107,10 +107,9 @@ Public Class GKObrJed3Report
         txtMojaFirma.Text = modMain.GetFirma.FirmaIme
         txtCopyRight.Text = My.Application.Info.Copyright
         If modMain.GetFirma.DatumNaDokumentima = True Then
-            ' Prezime must not be empty, or Substring(0, 1) throws.
-            txtUser.Text = modMain.GetUser.Ime & " " & modMain.GetUser.Prezime.Substring(0, 1) & ". " & Now()
+            txtUser.Text = modMain.GetUser.Ime & " " & Strings.Left(modMain.GetUser.Prezime, 1) & ". " & Now()
         Else
-            txtUser.Text = modMain.GetUser.Ime & " " & modMain.GetUser.Prezime.Substring(0, 1) & ". "
+            txtUser.Text = modMain.GetUser.Ime & " " & Strings.Left(modMain.GetUser.Prezime, 1) & ". "
         End If
     End Sub
 
