@@ -143,10 +143,10 @@ Public Class GKObrJedReport
         Me.txtCopyRight.Text =
       My.Application.Info.Copyright
         If GetFirma.DatumNaDokumentima Then
-            ' Only the first letter of Prezime is printed, so it must not be empty.
-            Me.txtUser.Text = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". " + Now
+            ' Only the first letter of Prezime is printed; an empty surname prints none.
+            Me.txtUser.Text = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". " + Now
         Else
-            Me.txtUser.Text = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". "
+            Me.txtUser.Text = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". "
         End If
 
     End Sub
