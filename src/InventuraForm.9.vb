@@ -138,12 +138,11 @@ Partial Public Class InventuraForm
 
         Dim dobjFoot2 = "[Page # of Pages #]"
 
-        ' Substring(0, 1) needs a non-empty surname.
-        Dim dobjFoot3 As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim dobjFoot3 As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         If GetFirma.DatumNaDokumentima = True Then
-            dobjFoot3 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            dobjFoot3 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            dobjFoot3 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            dobjFoot3 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         Dim footerObjPrint = TryCast(PrintableComponentLink1.PageHeaderFooter, DevExpress.XtraPrinting.PageHeaderFooter)
@@ -173,11 +172,11 @@ Partial Public Class InventuraForm
 
         Dim dobjFoot2 = "[Page # of Pages #]"
 
-        Dim dobjFoot3 As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim dobjFoot3 As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         If GetFirma.DatumNaDokumentima = True Then
-            dobjFoot3 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            dobjFoot3 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            dobjFoot3 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            dobjFoot3 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         Dim footerObjPrint = TryCast(PrintableComponentLink2.PageHeaderFooter, DevExpress.XtraPrinting.PageHeaderFooter)
