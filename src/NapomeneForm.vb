@@ -278,11 +278,10 @@ Public Class NapomeneForm
         tv = Me.Text
         Dim Copy As String = My.Application.Info.Copyright
         Dim CopyPage As String = "[Page # of Pages #]"
-        ' Needs a non-empty surname; Substring(0, 1) throws on an empty one.
-        Dim CopyReportedBy As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim CopyReportedBy As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         If GetFirma.DatumNaDokumentima = True Then
-            CopyReportedBy = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now()
-        Else : CopyReportedBy = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            CopyReportedBy = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now()
+        Else : CopyReportedBy = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
         Dim pageHF As PageHeaderFooter = TryCast(PrintableComponent1.PageHeaderFooter, PageHeaderFooter) : pageHF.Header.Content.Clear() : pageHF.Footer.Content.Clear()
         ' The three strings fill the left, centre and right footer cells. The bracketed text is
