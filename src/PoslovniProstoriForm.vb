@@ -360,7 +360,7 @@ Public Class PoslovniProstoriForm
         Dim PrintHeader2 As String = ""
         Dim PrintHeader3 As String = My.Application.Info.Copyright
         Dim PrintHeader4 As String = "[Page # of Pages #]"
-        Dim PrintHeader5 As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim PrintHeader5 As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
 
         Dim view As ColumnView = DirectCast(GCObjekti.FocusedView, ColumnView)
         Dim ObjekatID As String = CStr(view.GetRowCellValue(view.FocusedRowHandle, col_ID))
@@ -370,9 +370,9 @@ Public Class PoslovniProstoriForm
         ' The print time is added after the user's first name and surname initial only when the
         ' firm enables dates on documents.
         If GetFirma.DatumNaDokumentima Then
-            PrintHeader5 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            PrintHeader5 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            PrintHeader5 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            PrintHeader5 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         ' Both sections are cleared before filling, so repeated prints don't pile up entries. The
