@@ -501,13 +501,12 @@ Partial Public Class PrijenosniceForm
         ' the page total.
         Dim Naziv As String = "[Page # of Pages #]"
 
-        ' Prezime must be non-empty, because Substring(0, 1) throws on an empty surname.
-        Dim Nausernik As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim Nausernik As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
 
         If GetFirma.DatumNaDokumentima Then
-            Nausernik = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now()
+            Nausernik = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now()
         Else
-            Nausernik = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            Nausernik = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         Dim HeaderFooter As PageHeaderFooter = TryCast(PrintableComponentLink1.PageHeaderFooter, PageHeaderFooter)
