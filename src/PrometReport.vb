@@ -178,9 +178,9 @@ Public Class PrometReport
         If GetFirma.DatumNaDokumentima Then
             ' The footer shows the first name, the surname's first letter and a period. The
             ' current date and time are added only when the company sets DatumNaDokumentima.
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
     End Sub
 End Class
