@@ -327,9 +327,8 @@ Public Class PutniVozilaTeretniForm
                 Dim myT As String = ""
                 Dim myFT As String = My.Application.Info.Copyright
                 Dim myFN As String = "[Page # of Pages #]"
-                ' Prezime must have at least one character, or Substring throws.
-                Dim myUser As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
-                If GetFirma.DatumNaDokumentima Then myUser = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+                Dim myUser As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
+                If GetFirma.DatumNaDokumentima Then myUser = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
                 ' Header and footer are cleared first so repeated prints don't pile up entries.
                 ' The three strings fill the left, centre and right areas.
                 CType(PrintableComponent1.PageHeaderFooter, DevExpress.XtraPrinting.PageHeaderFooter).Header.Content.Clear()
