@@ -58,11 +58,10 @@ Public Class RMAkcijaOdlukaReport
     Private Sub FixedResursi()
         txtCopyRight.Text = My.Application.Info.Copyright
 
-        ' Prezime must not be empty, because Substring(0, 1) throws on an empty string.
         If GetFirma.DatumNaDokumentima = True Then
-            txtUser.Text = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". " & Now
+            txtUser.Text = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". " & Now
         Else
-            txtUser.Text = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". "
+            txtUser.Text = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". "
         End If
     End Sub
 End Class
