@@ -277,7 +277,7 @@ Partial Public Class RMArtikalInfoForm
     ''' <summary>
     ''' True prints the stock grid through PrintableComponent1, and False prints the purchase grid
     ''' through PrintableComponent2. "[Page # of Pages #]" is filled in by XtraPrinting when the
-    ''' page is drawn. GetUser.Prezime must be non-empty for Substring(0, 1).
+    ''' page is drawn.
     ''' </summary>
     Private Sub Printaj(ByVal JeLiGornji As Boolean)
         Dim rptNaziv As String = "lorneTra EDI - " & GetFirma.FirmaIme
@@ -285,13 +285,13 @@ Partial Public Class RMArtikalInfoForm
         Dim copyright As String = My.Application.Info.Copyright
 
         Dim stranica As String = "[Page # of Pages #]"
-        Dim user As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim user As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         ' The user label is the first name plus the surname initial. The current time is appended
         ' only when the company prints dates on documents.
         If GetFirma.DatumNaDokumentima Then
-            user = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            user = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            user = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            user = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
         If JeLiGornji Then
             Dim myPageFooter As PageHeaderFooter
