@@ -197,12 +197,11 @@ Partial Public Class RMArtikliProizReport
         txtMojaFirma.Text = GetFirma.FirmaIme
         txtCopyRight.Text = My.Application.Info.Copyright
         If GetFirma.DatumNaDokumentima Then
-            ' Prezime must be non-empty, or Substring(0, 1) throws. The text is first name,
-            ' surname initial and a dot, followed by the current date and time only when the firm
-            ' prints dates on documents.
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            ' The text is first name, surname initial and a dot, followed by the current date and
+            ' time only when the firm prints dates on documents.
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
     End Sub
