@@ -257,11 +257,10 @@ Public Class RMGarancija
         txtCopyRight.Text = My.Application.Info.Copyright
 
         If GetFirma.DatumNaDokumentima Then
-            ' Prezime must be non-empty for Substring(0, 1). With the date enabled the footer
-            ' reads "Ime P. date".
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            ' With the date enabled the footer reads "Ime P. date".
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
     End Sub
 
