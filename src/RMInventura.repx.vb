@@ -82,10 +82,9 @@ Public Class RMInvListaReport
         txtMojaFirma.Text = GetFirma.FirmaIme
         txtCopyRight.Text = My.Application.Info.Copyright.ToString
         If GetFirma.DatumNaDokumentima Then
-            ' Prezime must be non-empty for Substring(0, 1).
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
     End Sub
 End Class
