@@ -5,10 +5,9 @@ Public Class RMInventuraLReport
         txtCopyRight.Text = My.Application.Info.Copyright.ToString
 
         If GetFirma.DatumNaDokumentima Then
-            ' Prezime must have at least one character, otherwise Substring(0, 1) throws.
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
 
         End If
 
