@@ -85,10 +85,9 @@ Public Class RMIzdatnicaLotovi
     Private Sub FixedResursi()
         Me.txtCopyRight.Text = My.Application.Info.Copyright
         If (GetFirma.DatumNaDokumentima = True) Then
-            ' Prezime must be non-empty, or Substring throws.
-            Me.txtUser.Text = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". " + Now
+            Me.txtUser.Text = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". " + Now
         Else
-            Me.txtUser.Text = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". "
+            Me.txtUser.Text = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". "
         End If
     End Sub
 
