@@ -9,11 +9,10 @@ Partial Public Class RMKartica
         txtMojaFirma.Text = modMain.GetFirma.FirmaIme
         txtCopyRight.Text = My.Application.Info.Copyright
         If modMain.GetFirma.DatumNaDokumentima = True Then
-            ' Prezime must have at least one character, or Substring throws. The current time is
-            ' added only when the company prints dates on documents.
-            txtUser.Text = modMain.GetUser.Ime & " " & modMain.GetUser.Prezime.Substring(0, 1) & ". " & Now
+            ' The current time is added only when the company prints dates on documents.
+            txtUser.Text = modMain.GetUser.Ime & " " & Strings.Left(modMain.GetUser.Prezime, 1) & ". " & Now
         Else
-            txtUser.Text = modMain.GetUser.Ime & " " & modMain.GetUser.Prezime.Substring(0, 1) & ". "
+            txtUser.Text = modMain.GetUser.Ime & " " & Strings.Left(modMain.GetUser.Prezime, 1) & ". "
         End If
     End Sub
 
