@@ -138,10 +138,10 @@ Public Class RMKarticaSimple
         DirectCast(txtCopyRight, XRLabel).Text = My.Application.Info.Copyright
 
         If GetFirma().DatumNaDokumentima Then
-            ' Prezime must be non-empty, because its first letter is taken.
-            DirectCast(txtUser, XRLabel).Text = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". " & Now()
+            ' Only the first letter of Prezime is taken; an empty surname gives none.
+            DirectCast(txtUser, XRLabel).Text = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". " & Now()
         Else
-            DirectCast(txtUser, XRLabel).Text = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". "
+            DirectCast(txtUser, XRLabel).Text = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". "
         End If
 
     End Sub
