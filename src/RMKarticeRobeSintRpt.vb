@@ -149,11 +149,9 @@ Partial Public Class RMKarticeRobeSintRpt
         Me.txtCopyRight.Text = My.Application.Info.Copyright
 
         If GetFirma().DatumNaDokumentima = True Then
-            ' Substring(0, 1) throws on an empty surname, so Prezime must have at least one
-            ' character.
-            Me.txtUser.Text = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". " & CStr(Now)
+            Me.txtUser.Text = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". " & CStr(Now)
         Else
-            Me.txtUser.Text = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". "
+            Me.txtUser.Text = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". "
         End If
     End Sub
 
