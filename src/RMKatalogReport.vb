@@ -223,12 +223,11 @@ Public Class RMKatalogReport
 
         If GetFirma.DatumNaDokumentima Then
 
-            ' Substring(0, 1) needs a non-empty Prezime.
-            Me.txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            Me.txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
 
         Else
 
-            Me.txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            Me.txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
 
         End If
 
