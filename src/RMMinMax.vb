@@ -69,10 +69,9 @@ Public Class RMMinMax
         Me.txtMojaFirma.Text = GetFirma.FirmaIme
         Me.txtCopyRight.Text = My.Application.Info.Copyright
         If GetFirma.DatumNaDokumentima Then
-            ' The surname must be non-empty, since Substring(0, 1) throws on an empty string.
-            Me.txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            Me.txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            Me.txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            Me.txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
     End Sub
 
