@@ -118,9 +118,9 @@ Public Class RMNivelacijaReport
         Me.txtMojaFirma.Text = GetFirma().FirmaIme
         Me.txtCopyRight.Text = My.Application.Info.Copyright.ToString
         If GetFirma().DatumNaDokumentima Then
-            Me.txtUser.Text = GetUser().Ime + " " + GetUser().Prezime.Substring(0, 1) + ". " & Now()
+            Me.txtUser.Text = GetUser().Ime + " " + Strings.Left(GetUser().Prezime, 1) + ". " & Now()
         Else
-            Me.txtUser.Text = GetUser().Ime + " " + GetUser().Prezime.Substring(0, 1) + ". "
+            Me.txtUser.Text = GetUser().Ime + " " + Strings.Left(GetUser().Prezime, 1) + ". "
         End If
 
     End Sub
