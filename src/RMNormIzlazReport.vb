@@ -71,10 +71,9 @@ Public Class RMNormIzlazReport
 
         'Potpis ko je štampo
         If GetFirma.DatumNaDokumentima Then
-            ' Prezime must be non-empty; Substring(0, 1) throws on an empty string.
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
     End Sub
