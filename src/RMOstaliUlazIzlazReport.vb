@@ -78,10 +78,9 @@ Public Class RMOstaliUlazIzlazReport
         txtMojaFirma.Text = GetFirma.FirmaIme
         txtCopyRight.Text = My.Application.Info.Copyright.ToString
         If GetFirma.DatumNaDokumentima Then
-            ' The surname must be non-empty, or Substring(0, 1) throws.
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
     End Sub
 
