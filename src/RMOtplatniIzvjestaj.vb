@@ -66,10 +66,9 @@ Public Class RMOtplatniIzvjestaj
 
         txtCopyRight.Text = My.Application.Info.Copyright.ToString
         If GetFirma.DatumNaDokumentima Then
-            ' Needs a non-empty surname, because Substring(0, 1) throws on one.
-            txtUser.Text = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". " & Now
+            txtUser.Text = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". " & Now
         Else
-            txtUser.Text = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". "
+            txtUser.Text = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". "
         End If
     End Sub
 
