@@ -549,11 +549,10 @@ Public Class RMOtpremnica
         Me.txtCopyRight.Text = My.Application.Info.Copyright
         ' NAMING 
         If GetFirma.DatumNaDokumentima = True Then
-            ' Prezime must not be empty, because Substring(0, 1) throws on an empty string. The
-            ' timestamp uses the current culture.
-            Me.txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            ' The timestamp uses the current culture.
+            Me.txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            Me.txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            Me.txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
     End Sub
