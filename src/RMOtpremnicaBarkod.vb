@@ -404,10 +404,9 @@ Public Class RMOtpremnicaBarkod
     Private Sub FixedResursi()
         txtCopyRight.Text = My.Application.Info.Copyright
         If GetFirma().DatumNaDokumentima Then
-            ' An empty surname makes Substring throw.
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now()
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now()
         Else
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
     End Sub
 
