@@ -297,10 +297,9 @@ Public Class RMPDV_SL2
         Me.txtCopyRight.Text = My.Application.Info.Copyright
 
         If GetFirma.DatumNaDokumentima = True Then
-            ' This needs a non-empty surname, because Substring(0, 1) throws on an empty string.
-            Me.txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            Me.txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            Me.txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            Me.txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
     End Sub
 
