@@ -49,10 +49,9 @@ Public Class RMPolitikeReport
         txtMojaFirma.Text = GetFirma.FirmaIme
         txtCopyRight.Text = My.Application.Info.Copyright
         If GetFirma.DatumNaDokumentima Then
-            ' Prezime must be non-empty, or Substring throws.
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now()
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now()
         Else
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
     End Sub
 
