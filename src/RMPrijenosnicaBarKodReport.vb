@@ -103,10 +103,9 @@ Public Class RMPrijenosnicaBarKodReport
         txtCopyRight.Text = My.Application.Info.Copyright.ToString
 
         If GetFirma.DatumNaDokumentima = True Then
-            ' Prezime must have at least one character, or Substring throws.
-            txtUser.Text = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". " + Now
+            txtUser.Text = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". " + Now
         Else
-            txtUser.Text = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". "
+            txtUser.Text = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". "
         End If
 
     End Sub
