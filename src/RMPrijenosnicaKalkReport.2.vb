@@ -301,10 +301,10 @@ Partial Public Class RMPrijenosnicaKalkReport
         txtMojaFirma.Text = GetFirma.FirmaIme
         txtCopyRight.Text = My.Application.Info.Copyright.ToString
         If GetFirma.DatumNaDokumentima = True Then
-            ' Prezime must have at least one character, since its first letter is taken.
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now()
+            ' Only the first letter of Prezime is taken; an empty Prezime gives none.
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now()
         Else
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
     End Sub
 
