@@ -228,12 +228,11 @@ Public Class RMProdajaArtiklaForm
         Dim Titl As String = Me.Text
         Dim Copy As String = My.Application.Info.Copyright
         Dim PgNum As String = "[Page # of Pages #]"
-        ' Prezime must be non-empty, or Substring(0, 1) throws.
-        Dim UserName As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim UserName As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         If GetFirma.DatumNaDokumentima Then
-            UserName = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            UserName = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            UserName = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            UserName = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
         Dim pageHF As PageHeaderFooter = TryCast(PrintableComponent1.PageHeaderFooter, PageHeaderFooter)
         pageHF.Header.Content.Clear()
