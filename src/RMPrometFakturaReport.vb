@@ -228,10 +228,9 @@ Public Class RMPrometFakturaReport
         txtMojaFirma.Text = GetFirma.FirmaIme
         txtCopyRight.Text = My.Application.Info.Copyright
         If GetFirma.DatumNaDokumentima = True Then
-            ' Prezime must not be empty, or Substring(0, 1) throws.
-            txtUser.Text = String.Format("{0} {1}. {2}", GetUser.Ime, GetUser.Prezime.Substring(0, 1), Now)
+            txtUser.Text = String.Format("{0} {1}. {2}", GetUser.Ime, Strings.Left(GetUser.Prezime, 1), Now)
         Else
-            txtUser.Text = String.Format("{0} {1}. ", GetUser.Ime, GetUser.Prezime.Substring(0, 1))
+            txtUser.Text = String.Format("{0} {1}. ", GetUser.Ime, Strings.Left(GetUser.Prezime, 1))
         End If
 
     End Sub
