@@ -125,10 +125,9 @@ Public Class RMPrometSmjenePoArtPumpe
         txtMojaFirma.Text = GetFirma.FirmaIme
         txtCopyRight.Text = My.Application.Info.Copyright
         If GetFirma.DatumNaDokumentima Then
-            ' Prezime must be non-empty, or Substring(0, 1) throws.
-            txtUser.Text = String.Format("{0} {1}. {2}", GetUser.Ime, GetUser.Prezime.Substring(0, 1), Now())
+            txtUser.Text = String.Format("{0} {1}. {2}", GetUser.Ime, Strings.Left(GetUser.Prezime, 1), Now())
         Else
-            txtUser.Text = String.Format("{0} {1}. ", GetUser.Ime, GetUser.Prezime.Substring(0, 1))
+            txtUser.Text = String.Format("{0} {1}. ", GetUser.Ime, Strings.Left(GetUser.Prezime, 1))
         End If
 
     End Sub
