@@ -142,11 +142,10 @@ Public Class RMPrometSmjenePoArtReport
         txtMojaFirma.Text = GetFirma.FirmaIme
         txtCopyRight.Text = My.Application.Info.Copyright
         If GetFirma.DatumNaDokumentima Then
-            ' Substring needs a surname of at least one character. The result is the first name
-            ' followed by the surname initial and a dot.
-            txtUser.Text = String.Format("{0} {1}. {2}", GetUser.Ime, GetUser.Prezime.Substring(0, 1), Now)
+            ' The result is the first name followed by the surname initial and a dot.
+            txtUser.Text = String.Format("{0} {1}. {2}", GetUser.Ime, Strings.Left(GetUser.Prezime, 1), Now)
         Else
-            txtUser.Text = String.Format("{0} {1}. ", GetUser.Ime, GetUser.Prezime.Substring(0, 1))
+            txtUser.Text = String.Format("{0} {1}. ", GetUser.Ime, Strings.Left(GetUser.Prezime, 1))
         End If
     End Sub
 End Class
