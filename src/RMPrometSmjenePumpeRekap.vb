@@ -127,9 +127,9 @@ Public Class RMPrometSmjenePumpeRekap
 
         'Prepare
         If GetFirma.DatumNaDokumentima Then
-            txtUser.Text = String.Format("{0} {1}. {2}", GetUser.Ime, GetUser.Prezime.Substring(0, 1), Now)
+            txtUser.Text = String.Format("{0} {1}. {2}", GetUser.Ime, Strings.Left(GetUser.Prezime, 1), Now)
         Else
-            txtUser.Text = String.Format("{0} {1}. ", GetUser.Ime, GetUser.Prezime.Substring(0, 1))
+            txtUser.Text = String.Format("{0} {1}. ", GetUser.Ime, Strings.Left(GetUser.Prezime, 1))
         End If
     End Sub
 
