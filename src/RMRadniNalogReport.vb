@@ -267,9 +267,9 @@ Public Class RMRadniNalogReport
         Me.txtCopyRight.Text = My.Application.Info.Copyright.ToString
         'korisnik i vrijeme punjenja
         If GetFirma.DatumNaDokumentima Then
-            Me.txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            Me.txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            Me.txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            Me.txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
     End Sub
 
