@@ -85,10 +85,9 @@ Public Class RMRokoviReport
         txtCopyRight.Text = My.Application.Info.Copyright
 
         If GetFirma.DatumNaDokumentima = True Then
-            ' Substring(0, 1) needs a non-empty surname, or it throws.
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
     End Sub
 End Class
