@@ -792,9 +792,9 @@ Public Class RMStareZaliheReport
         ' The current date and time are added to the user line only when the firm prints dates on
         ' documents.
         If GetFirma.DatumNaDokumentima Then
-            Me.txtUser.Text = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". " & Now()
+            Me.txtUser.Text = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". " & Now()
         Else
-            Me.txtUser.Text = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". "
+            Me.txtUser.Text = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". "
         End If
 
     End Sub
