@@ -532,13 +532,12 @@ Public Class RMUpitnaPivotSmjene
         Dim myH2 As String = "" 'opcije
         Dim myH3 As String = My.Application.Info.Copyright
         Dim myF1 As String = "[Page # of Pages #]"
-        ' An empty Prezime makes Substring throw.
-        Dim myF2 As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim myF2 As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
 
         If GetFirma.DatumNaDokumentima Then
-            myF2 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            myF2 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            myF2 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            myF2 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
         Dim ph As DevExpress.XtraPrinting.PageHeaderFooter = TryCast(PrintableComponentLink1.PageHeaderFooter, DevExpress.XtraPrinting.PageHeaderFooter)
 
