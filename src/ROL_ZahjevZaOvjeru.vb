@@ -57,10 +57,9 @@ Public Class ROL_ZahjevZaOvjeru
         txtMojaFirma.Text = GetFirma.FirmaIme
         txtCopyRight.Text = My.Application.Info.Copyright
         If GetFirma.DatumNaDokumentima = True Then
-            ' Substring throws if Prezime is empty.
-            txtUser.Text = (GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now())
+            txtUser.Text = (GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now())
         Else
-            txtUser.Text = (GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". ")
+            txtUser.Text = (GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". ")
         End If
     End Sub
 End Class
