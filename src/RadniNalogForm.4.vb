@@ -197,15 +197,15 @@ Partial Public Class RadniNalogForm
         Dim PageFooterFirma As String = My.Application.Info.Copyright
         ' DevExpress fills in this placeholder on each page with the page number and page count.
         Dim PageFooterPageXofY As String = "[Page # of Pages #]"
-        ' The surname must not be empty, because its first letter is taken as an initial.
-        Dim PageFooterPrintedBY As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        ' The first letter of the surname is taken as an initial; an empty surname gives none.
+        Dim PageFooterPrintedBY As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
 
         ' The print time is added to the footer only when the company setting DatumNaDokumentima
         ' is on.
         If GetFirma.DatumNaDokumentima = True Then
-            PageFooterPrintedBY = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & CStr(Now)
+            PageFooterPrintedBY = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & CStr(Now)
         Else
-            PageFooterPrintedBY = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            PageFooterPrintedBY = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         Dim headerFooter As PageHeaderFooter = TryCast(PrintableComponentLink2.PageHeaderFooter, PageHeaderFooter)
