@@ -244,12 +244,12 @@ Partial Public Class RealUgovoriForm
         Dim hPrazno As String = ""
         Dim fPoruka As String = My.Application.Info.Copyright
         Dim fPage As String = "[Page # of Pages #]"
-        Dim fUsers As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim fUsers As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
 
         If GetFirma.DatumNaDokumentima Then
-            fUsers = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            fUsers = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            fUsers = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            fUsers = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         ' Header and footer each take three strings, placed left, centre and right. "[Page # of
