@@ -88,10 +88,9 @@ Public Class ReportF2
         Me.txtCopyRight.Text = My.Application.Info.Copyright.ToString
 
         If GetFirma.DatumNaDokumentima Then
-            ' Prezime must not be empty, because Substring(0, 1) throws otherwise.
-            Me.txtUser.Text = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". " + Now
+            Me.txtUser.Text = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". " + Now
         Else
-            Me.txtUser.Text = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". "
+            Me.txtUser.Text = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". "
         End If
     End Sub
 
