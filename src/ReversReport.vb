@@ -38,9 +38,9 @@ Public Class ReversReport
         txtCopyRight.Text = My.Application.Info.Copyright
 
         If GetFirma.DatumNaDokumentima Then
-            txtUser.Text = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". " + CStr(Now)
+            txtUser.Text = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". " + CStr(Now)
         Else
-            txtUser.Text = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". "
+            txtUser.Text = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". "
         End If
 
 
