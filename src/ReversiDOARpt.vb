@@ -92,11 +92,10 @@ Public Class ReversiDOARpt
         txtCopyRight.Text = My.Application.Info.Copyright.ToString
 
         If GetFirma.DatumNaDokumentima = True Then
-            ' The surname needs at least one character, because its first letter is printed as an
-            ' initial.
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            ' The first letter of the surname is printed as an initial; an empty surname prints none.
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
     End Sub
