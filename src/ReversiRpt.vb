@@ -101,10 +101,9 @@ Public Class ReversiRpt
         mojaFirma.Text = GetFirma().FirmaIme & ", " & GetFirma.Adresa & ", " & GetFirma().ZIP & " " & GetFirma().GradIme & ", Tel:" & GetFirma().Tel
         txtCopyRight.Text = My.Application.Info.Copyright.ToString
         If GetFirma.DatumNaDokumentima Then
-            ' Prezime must not be empty, or Substring(0, 1) throws.
-            txtUser.Text = GetUser().Ime + " " + GetUser().Prezime.Substring(0, 1) & ". " & Now()
+            txtUser.Text = GetUser().Ime + " " + Strings.Left(GetUser().Prezime, 1) & ". " & Now()
         Else
-            txtUser.Text = GetUser().Ime + " " + GetUser().Prezime.Substring(0, 1) & ". "
+            txtUser.Text = GetUser().Ime + " " + Strings.Left(GetUser().Prezime, 1) & ". "
         End If
     End Sub
 
