@@ -279,15 +279,14 @@ Public Class ReversiSitniForm
                 Dim RepHeader As String = Me.Text
                 Dim LinkInfo As String = My.Application.Info.Copyright
                 Dim PageInfo As String = "[Page # of Pages #]"
-                ' Prezime must have at least one character or Substring throws. The result is the
-                ' first name, the surname initial, ". " and a trailing space.
-                Dim UserName As String = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". "
+                ' The result is the first name, the surname initial, ". " and a trailing space.
+                Dim UserName As String = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". "
 
                 If GetFirma.DatumNaDokumentima Then
                     ' Now is turned into text with the current culture's date format.
-                    UserName = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". " + Now
+                    UserName = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". " + Now
                 Else
-                    UserName = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". "
+                    UserName = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". "
                 End If
 
                 Dim PageHF As DevExpress.XtraPrinting.PageHeaderFooter = TryCast(PrintableComponentLink1.PageHeaderFooter, DevExpress.XtraPrinting.PageHeaderFooter)
