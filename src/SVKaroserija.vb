@@ -352,12 +352,12 @@ Public Class SVKaroserija
         Dim t5 As String = "[Page # of Pages #]"
         Dim t6 As String
 
-        ' Prezime must not be empty, because Substring(0, 1) takes its first letter.
-        t6 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        ' Only the first letter of Prezime is taken; an empty Prezime gives none.
+        t6 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         If GetFirma.DatumNaDokumentima Then
-            t6 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            t6 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            t6 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            t6 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         With TryCast(PrintableComponentLink1.PageHeaderFooter, PageHeaderFooter)
