@@ -500,12 +500,11 @@ Public Class SVNormativiForm
       Header3 = ""
       ReportFooter = My.Application.Info.Copyright
       PageFooter = "[Page # of Pages #]"
-      ' Prezime must have at least one character or Substring throws.
-      Info = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+      Info = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
       If GetFirma.DatumNaDokumentima Then
-        Info = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+        Info = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
       Else
-        Info = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Info = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
       End If
 
       PgeHdrFtr = TryCast(PrintableComponentLink1.PageHeaderFooter, PageHeaderFooter)
