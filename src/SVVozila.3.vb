@@ -553,13 +553,13 @@ Partial Public Class SVVozila
         Dim PringFooter1 As String = My.Application.Info.Copyright
         ' The bracketed placeholder is filled in with page numbers by the printing system.
         Dim PrintFooter2 As String = "[Page # of Pages #]"
-        Dim PrintFooter3 As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim PrintFooter3 As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
 
         ' Adds the current date and time to the footer only when the company setting asks for it.
         If GetFirma.DatumNaDokumentima = True Then
-            PrintFooter3 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            PrintFooter3 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            PrintFooter3 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            PrintFooter3 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         ' Header and footer each take three parts: left, centre and right.
@@ -625,12 +625,12 @@ Partial Public Class SVVozila
         Dim PrintHeader3 As String = ""
         Dim PringFooter1 As String = My.Application.Info.Copyright
         Dim PrintFooter2 As String = "[Page # of Pages #]"
-        Dim PrintFooter3 As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim PrintFooter3 As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
 
         If GetFirma.DatumNaDokumentima = True Then
-            PrintFooter3 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            PrintFooter3 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            PrintFooter3 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            PrintFooter3 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         Dim pageHF As PageHeaderFooter = TryCast(PrintableComponentLink2.PageHeaderFooter, PageHeaderFooter)
