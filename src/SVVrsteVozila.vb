@@ -394,12 +394,12 @@ Partial Public Class SVVrsteVozila
         Dim copyright As String = My.Application.Info.Copyright
         ' Placeholder that the printing system replaces with the page number and the page count.
         Dim pageNumber As String = "[Page # of Pages #]"
-        Dim userIme As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim userIme As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
 
         If GetFirma.DatumNaDokumentima = True Then
-            userIme = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            userIme = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            userIme = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            userIme = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         ' ********************************************************************************************************
