@@ -312,12 +312,12 @@ Public Class SitniForm
       ' DevExpress replaces this placeholder with the current page and total page count. The three
       ' footer parts print left, centre and right.
       Dim PageNumber As String = "[Page # of Pages #]"
-      ' Takes the first letter of the surname, so an empty surname throws here.
-      Dim UserInfo As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+      ' Takes the first letter of the surname, or none when the surname is empty.
+      Dim UserInfo As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
       If GetFirma.DatumNaDokumentima Then
-         UserInfo = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+         UserInfo = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
       Else
-         UserInfo = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+         UserInfo = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
       End If
       Dim xPageHeaderFooter As DevExpress.XtraPrinting.PageHeaderFooter = TryCast(PrintableComponent1.PageHeaderFooter, DevExpress.XtraPrinting.PageHeaderFooter)
       xPageHeaderFooter.Header.Content.Clear()
