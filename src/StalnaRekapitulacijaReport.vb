@@ -86,10 +86,9 @@ Public Class StalnaRekapitulacijaReport
         lblValuta.Text = "(" & GetFirma.DomVal & ")"
 
         If GetFirma.DatumNaDokumentima = True Then
-            ' Prezime must hold at least one character, or Substring(0, 1) throws.
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now()
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now()
         Else
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
     End Sub
 
