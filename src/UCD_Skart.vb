@@ -59,10 +59,10 @@ Public Class UCD_Skart
     Private Sub FixedResursi()
         txtCopyRight.Text = My.Application.Info.Copyright
         If GetFirma.DatumNaDokumentima = True Then
-            ' Prezime must be non-empty; only its first letter is printed.
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            ' Only the first letter of Prezime is printed; an empty Prezime prints none.
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
     End Sub
 
