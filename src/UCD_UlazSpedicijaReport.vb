@@ -69,10 +69,10 @@ Public Class UCD_UlazSpedicijaReport
         txtCopyRight.Text = My.Application.Info.Copyright
 
         If GetFirma.DatumNaDokumentima Then
-            ' Needs a non-empty surname. Only its first letter is shown.
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now()
+            ' Only the first letter of the surname is shown; an empty surname shows none.
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now()
         Else
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
     End Sub
