@@ -279,12 +279,11 @@ Public Class UgovoriTemplateForm
         Dim myPageXY As String
         myPageXY = "[Page # of Pages #]"
         Dim myUserNameAndDate As String
-        ' An empty Prezime makes Substring(0, 1) throw.
-        myUserNameAndDate = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        myUserNameAndDate = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         If GetFirma.DatumNaDokumentima = True Then
-            myUserNameAndDate = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            myUserNameAndDate = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            myUserNameAndDate = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            myUserNameAndDate = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         ' Get the PageHeaderFooter object.
