@@ -259,15 +259,14 @@ Partial Public Class VirmaniForm
                 Dim BaseName As String = Me.Text
                 Dim version As String = My.Application.Info.Copyright
                 Dim pages As String = "[Page # of Pages #]"
-                ' Only the first letter of the surname is printed, so an empty surname throws at
-                ' Substring.
-                Dim user As String = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". "
+                ' Only the first letter of the surname is printed; an empty surname prints none.
+                Dim user As String = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". "
                 ' With DatumNaDokumentima set, the current date and time are appended after the
                 ' user's name in the footer.
                 If GetFirma.DatumNaDokumentima Then
-                    user = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". " & Now
+                    user = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". " & Now
                 Else
-                    user = GetUser.Ime + " " + GetUser.Prezime.Substring(0, 1) + ". "
+                    user = GetUser.Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". "
                 End If
                 Dim pf As PageHeaderFooter = TryCast(PrintableComponent1.PageHeaderFooter, PageHeaderFooter)
                 pf.Header.Content.Clear()
