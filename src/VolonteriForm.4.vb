@@ -218,13 +218,13 @@ Partial Public Class VolonteriForm
             Dim lin3 As String = LR(3001)
             Dim lin4 As String = My.Application.Info.Copyright
             Dim lin5 As String = "[Page # of Pages #]"
-            ' Assumes a non-empty surname, since its first letter is taken as the initial.
-            Dim lin6 As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            ' The first letter of the surname is taken as the initial; an empty surname gives none.
+            Dim lin6 As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
 
             If GetFirma.DatumNaDokumentima = True Then
-                lin6 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+                lin6 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
             Else
-                lin6 = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+                lin6 = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
             End If
 
             Dim objPHF As PageHeaderFooter = TryCast(PrintableComponentLink1.PageHeaderFooter, PageHeaderFooter)
