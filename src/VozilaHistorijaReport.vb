@@ -55,9 +55,9 @@ Public Class VozilaHistorijaReport
         txtCopyRight.Text = My.Application.Info.Copyright.ToString
 
         If GetFirma.DatumNaDokumentima = True Then
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". " & Now
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now
         Else
-            txtUser.Text = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+            txtUser.Text = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
 
         End If
 
