@@ -178,9 +178,9 @@ Public Class VozilaRadniNalogReport
         If GetFirma().DatumNaDokumentima Then
             ' Only the first letter of the surname is printed. The timestamp is added only when
             ' DatumNaDokumentima is set.
-            txtUser.Text = GetUser().Ime + " " + GetUser().Prezime.Substring(0, 1) + ". " & Now
+            txtUser.Text = GetUser().Ime + " " + Strings.Left(GetUser().Prezime, 1) + ". " & Now
         Else
-            txtUser.Text = GetUser().Ime + " " + GetUser().Prezime.Substring(0, 1) + ". "
+            txtUser.Text = GetUser().Ime + " " + Strings.Left(GetUser().Prezime, 1) + ". "
         End If
 
         ' The intake form has no parts list, so both the rows and their column header are hidden.
