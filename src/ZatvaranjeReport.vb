@@ -153,10 +153,9 @@ Public Class ZatvaranjeReport
         txtMojaFirma.Text = GetFirma().FirmaIme
         txtCopyRight.Text = My.Application.Info.Copyright.ToString
         If GetFirma().DatumNaDokumentima Then
-            ' An empty Prezime makes Substring throw.
-            txtUser.Text = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". " & Now
+            txtUser.Text = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". " & Now
         Else
-            txtUser.Text = GetUser().Ime & " " & GetUser().Prezime.Substring(0, 1) & ". "
+            txtUser.Text = GetUser().Ime & " " & Strings.Left(GetUser().Prezime, 1) & ". "
         End If
 
 
