@@ -8,7 +8,7 @@ Partial Module modPomocneFunkcije
     ''' (with the time when the firm prints dates on its documents).
     ''' </summary>
     Friend Sub PrintajLink(ByVal Link As DevExpress.XtraPrinting.PrintableComponentLink, ByVal Izgled As Object)
-        Dim korisnik As String = GetUser.Ime & " " & GetUser.Prezime.Substring(0, 1) & ". "
+        Dim korisnik As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         If GetFirma.DatumNaDokumentima Then korisnik &= Now
         Dim phf As DevExpress.XtraPrinting.PageHeaderFooter = TryCast(Link.PageHeaderFooter, DevExpress.XtraPrinting.PageHeaderFooter)
         phf.Header.Content.Clear()
