@@ -259,7 +259,7 @@ Partial Public Class GKDnevniForm
                                         Dim X() As String = GUID.Split("|")
                                         Dim myEx As String = IO.Path.GetExtension(X(0).ToString).ToLower
 
-                                        Select Case LCase(myEx)
+                                        Select Case myEx
                                             Case ".doc", ".docx"
                                                 GView.SetRowCellValue(j, col_DOCFLAG, 6)
                                             Case ".xls", ".xlsx"

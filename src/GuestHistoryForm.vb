@@ -285,7 +285,7 @@ Public Class GuestHistoryForm
         Dim extra As String = My.Application.Info.Copyright
         ' DevExpress replaces this placeholder with page numbers when the document is built.
         Dim page As String = "[Page # of Pages #]"
-        Dim userName As String = GetUser().Ime + " " + GetUser.Prezime.Substring(0, Math.Min(1, GetUser.Prezime.Length)) + ". "
+        Dim userName As String = GetUser().Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". "
 
         Dim vievFocused As ColumnView = CType(GCGosti.FocusedView, ColumnView)
         Dim P_NAZIV As String = vievFocused.GetRowCellValue(vievFocused.FocusedRowHandle, col_P_NAZIV)
@@ -294,9 +294,9 @@ Public Class GuestHistoryForm
         ' An empty Prezime yields no initial. Now() is appended as text in the current
         ' culture's date format.
         If GetFirma().DatumNaDokumentima = True Then
-            userName = GetUser().Ime + " " + GetUser.Prezime.Substring(0, Math.Min(1, GetUser.Prezime.Length)) + ". " + Now()
+            userName = GetUser().Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". " + Now()
         Else
-            userName = GetUser().Ime + " " + GetUser.Prezime.Substring(0, Math.Min(1, GetUser.Prezime.Length)) + ". "
+            userName = GetUser().Ime + " " + Strings.Left(GetUser.Prezime, 1) + ". "
         End If
 
 

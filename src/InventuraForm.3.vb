@@ -351,7 +351,8 @@ Partial Public Class InventuraForm
             Dim fileExt = Path.GetExtension(myfile(0).ToString)
 
             ' The extension is matched in lower case, so ".PDF" counts as ".pdf"; ".jpeg" gets the
-            ' default flag 5. The same mapping appears in UploadIztempCallback, and the two must stay in step.
+            ' default flag 5. The same mapping appears in UploadIztempCallback, and the two must
+            ' stay in step.
             Select Case LCase(fileExt)
                 Case ".doc", ".docx"
                     myview.SetFocusedRowCellValue(col_DOCFLAG, 6)

@@ -49,31 +49,28 @@ Partial Public Class InventuraForm
         DTImportciSAZaglavljem.Columns.Add("SIFRA", GetType(String))
         DTImportciSAZaglavljem.Columns.Add("RAZLIKA", GetType(Decimal))
 
-        Dim sr As StreamReader = New StreamReader(ImeFajla)
         Dim Linija As String
         Dim vrstice As String()
         Dim DRImport As DataRow
-        Try
-        While sr.EndOfStream = False
-            Linija = sr.ReadLine()
-            ' Header and empty lines are skipped. Any other line needs at least one ';', or
-            ' vrstice(1) does not exist.
-            If Linija.StartsWith("SIFRA;") Then
-                Continue While
-            End If
-            If Linija = "" Then
-                Continue While
-            End If
+        Using sr As New StreamReader(ImeFajla)
+            While sr.EndOfStream = False
+                Linija = sr.ReadLine()
+                ' Header and empty lines are skipped. Any other line needs at least one ';', or
+                ' vrstice(1) does not exist.
+                If Linija.StartsWith("SIFRA;") Then
+                    Continue While
+                End If
+                If Linija = "" Then
+                    Continue While
+                End If
 
-            vrstice = Linija.Split(";")
-            DRImport = DTImportciSAZaglavljem.NewRow
-            DRImport("SIFRA") = vrstice(0)
-            DRImport("RAZLIKA") = StrToDec(vrstice(1))
-            DTImportciSAZaglavljem.Rows.Add(DRImport)
-        End While
-        Finally
-            sr.Close()
-        End Try
+                vrstice = Linija.Split(";")
+                DRImport = DTImportciSAZaglavljem.NewRow
+                DRImport("SIFRA") = vrstice(0)
+                DRImport("RAZLIKA") = StrToDec(vrstice(1))
+                DTImportciSAZaglavljem.Rows.Add(DRImport)
+            End While
+        End Using
 
         ' Loops over the items in the grid, not over the file. File codes with no grid item are
         ' ignored.

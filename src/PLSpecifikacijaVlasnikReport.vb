@@ -100,17 +100,13 @@ Partial Public Class PLSpecifikacijaVlasnikReport
             GlobalServiceMessage("PLSpecifikacijaVlasnikReport", ex.ToString)
 
         Finally
-            ' This runs in Finally so the service client is closed, or aborted when it cannot be
-            ' closed, on the error and exception paths too.
-            Try
-                If SolreRelService.State = System.ServiceModel.CommunicationState.Faulted Then
-                    SolreRelService.Abort()
-                Else
-                    SolreRelService.Close()
-                End If
-            Catch
+            ' This runs in Finally so the service client is closed, or aborted when faulted, on the
+            ' error and exception paths too.
+            If SolreRelService.State = System.ServiceModel.CommunicationState.Faulted Then
                 SolreRelService.Abort()
-            End Try
+            Else
+                SolreRelService.Close()
+            End If
 
         End Try
     End Sub

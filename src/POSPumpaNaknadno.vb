@@ -254,7 +254,6 @@ Public Class POSPumpaNaknadno
             Using sr As New StreamReader(e.FullPath, True)
                 Do
                 Loop While fajlSader = sr.ReadLine() AndAlso Not sr.EndOfStream
-                sr.Close()
             End Using
             fajlSader = File.ReadAllText(e.FullPath)
         Catch ex As IOException

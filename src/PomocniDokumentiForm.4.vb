@@ -434,8 +434,6 @@ Partial Public Class PomocniDokumentiForm
 
         ' The company name sits top-left in a fixed 150×25 box.
         e.Graph.DrawString(GetFirma.FirmaIme, Color.Black, New RectangleF(0, 0, 150, 25), BorderSide.None).Font = New Font("Tahoma", 8.25!, FontStyle.Regular)
-
-        textBrick1.StringFormat = New BrickStringFormat(StringAlignment.Center)
     End Sub
 
     Private Sub LoadUserSettings()

@@ -121,8 +121,8 @@ Partial Public Class RMNarudzbeKupacaForm
             If Not String.IsNullOrWhiteSpace(Putanja) AndAlso Not Putanja.StartsWith("ERROR:") Then
 
                 Dim delovi() As String = Putanja.Split("|"c)
-                ' The extension is matched in lower case, so ".PDF" counts as ".pdf"; ".jpeg" gets the generic
-                ' flag 5. This mapping is repeated in UploadIztempCallback, and both must stay the
+                ' The extension is matched in lower case, so ".PDF" counts as ".pdf"; ".jpeg" gets
+                ' the generic flag 5. This mapping is repeated in UploadIztempCallback, and both must stay the
                 ' same.
                 Select Case LCase(System.IO.Path.GetExtension(delovi(0).ToString))
                     Case ".doc", ".docx" : views.SetFocusedRowCellValue(colDOCFLAG, 6)
