@@ -409,6 +409,7 @@ Public Class PoslovniProstoriForm
                     ' row 2 gets the selection. After deleting row 0, nothing is selected here.
                     dsPoslovni.Tables(0).Rows.Remove(GView.GetDataRow(myRowIndex))
                     If myRowIndex > 0 And dvPoslovni.Count > 0 Then GView.SelectRow(myRowIndex - 1)
+                    ButtonsEnabled()
                 End If
             End If
         End If
@@ -547,7 +548,7 @@ Public Class PoslovniProstoriForm
             txtDokument.Text = ""
         Else
             MyDDC = dt.Rows(0)("PP_DDC_ID")
-            txtDokument.Text = ""
+            txtDokument.Text = MyDDC.ToString
         End If
 
         ceAktivno.Checked = dt.Rows(0)("PP_AKTIVNO")
@@ -650,7 +651,7 @@ Public Class PoslovniProstoriForm
         ' An empty result means the browse was cancelled, and the current document reference is
         ' kept.
         If dokID <> "" Then
-            txtDokument.Text = ""
+            txtDokument.Text = dokID
             MyDDC = dokID
         End If
     End Sub
