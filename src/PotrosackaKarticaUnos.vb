@@ -42,8 +42,18 @@ Public Class PotrosackaKarticaUnos
                     Me.Close()
 
                 Else
-                    ' CLng must parse the whole text as a number; letters raise an exception here.
-                    Dim decremetovanaKartica As String = dec2Hex(CLng(potrosackaKartica.Text))
+                    ' CLng must parse the whole text as a number; other input is cleared here.
+                    Dim brojKartice As Long
+                    Try
+                        brojKartice = CLng(potrosackaKartica.Text)
+                    Catch ex As InvalidCastException
+                        potrosackaKartica.Text = String.Empty
+                        Return
+                    Catch ex As OverflowException
+                        potrosackaKartica.Text = String.Empty
+                        Return
+                    End Try
+                    Dim decremetovanaKartica As String = dec2Hex(brojKartice)
                     _karticaCallback(decremetovanaKartica)
                     Me.Close()
                 End If
