@@ -76,12 +76,15 @@ Public Class PrijavaGreskeForm
     Try
       Call SetHourGlass(True)
       System.Threading.Thread.Sleep(1500)
-      oGLBL.PrijavaGreskeAsync(MemoEdit1.Text)
+      oGLBL.PrijavaGreske(MemoEdit1.Text)
+      oGLBL.Close()
       SetHourGlass(False)
       OKMessage("Hvala! Podaci koji sadrže grešku su poslani u lorneTra." & vbCrLf & "Thank you! Error data sent to lorneTra.")
 
-    Catch
-
+    Catch ex As Exception
+      oGLBL.Abort()
+      SetHourGlass(False)
+      WarningMessage(ex.Message)
     End Try
 
   End Sub
