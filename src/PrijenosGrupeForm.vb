@@ -158,6 +158,7 @@ Public Class PrijenosGrupeForm
 
             'provjera da li postojeća sifra
             Dim oPartner As New classPartneri(txtSifra.Text)
+            Try
 
             ' A non-empty Naziv means the partner code exists. The following PromjenaSifre takes
             ' the new code first, unlike the item version.
@@ -183,7 +184,9 @@ Public Class PrijenosGrupeForm
                 Me.DialogResult = DialogResult.Cancel
             End If
 
-            oPartner.Dispose()
+            Finally
+                oPartner.Dispose()
+            End Try
 
         ElseIf Me._Posiljalac = Posiljaoc.Stalna Then
 
@@ -237,7 +240,7 @@ Public Class PrijenosGrupeForm
         'ako se radi o artiklu onda izlistaj barkodove
         'kod lorneTra je moguće imati više različitih lika za šifru
         If Me._Posiljalac = Posiljaoc.Artikli Then
-            Dim oArtikal As New classArtikal(Me._StaraSifra)
+            Using oArtikal As New classArtikal(Me._StaraSifra)
             For Each oBK As classArtikalBarkodovi In oArtikal.BarKodovi
                 'provjeri ako je barkod tipa ciglice
                 If Len(oBK.BarKod) = 13 Then
@@ -245,6 +248,7 @@ Public Class PrijenosGrupeForm
                     Exit Sub
                 End If
             Next
+            End Using
         End If
 
     End Sub
