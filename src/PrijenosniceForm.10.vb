@@ -139,7 +139,7 @@ Partial Public Class PrijenosniceForm
                         txtPorez2.Tag = FormatNumber((CDec(txtMPC2.Text) * CDec(txtPorezPos.Text)) / (CDec(txtPorezPos.Text) + 100), 10)
                         txtPorez2.Text = FormatNumber(txtPorez2.Tag, 2)
                         txtVPC2.Text = FormatNumber(CDec(txtMPC2.Text) - CDec(txtPorez2.Tag), gZ)
-                        txtMarza2.Text = FormatNumber(CDec(txtVPC2.Text) - CDec(txtNC2.Text), gNC)
+                        txtMarza2.Text = FormatNumber(CDec(txtVPC2.Text) - CDec(txtNC2.Text), gZ)
 
                     Else
                         txtVPC2.Text = txtVPC1.Text
