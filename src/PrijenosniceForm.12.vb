@@ -276,7 +276,7 @@ Partial Public Class PrijenosniceForm
 
 
         Using importbrojila As New RMUpitnaImportExcel
-            importbrojila.mySkladiste = _Konto
+            importbrojila.mySkladiste = iKonto
             importbrojila.myZagID = GVZag.GetFocusedRowCellValue(colRMZ_ID)
             importbrojila.CallBackExcel = AddressOf ExcellCallBack
             ' Tells the dialog which sheet layout it expects: column A holds the item code, column
