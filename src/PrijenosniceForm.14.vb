@@ -106,6 +106,7 @@ Partial Public Class PrijenosniceForm
         f.myCallBack = New Fefo3SaveDelegat(AddressOf LocalFefo3CallBack)
         f.Owner = Me
         f.ShowDialog()
+        f.Dispose()
     End Sub
     Private Sub LocalFefo3CallBack(ByVal Sifra As String, ByVal BarKod As String, ByVal Lot As String, ByVal isNew As Boolean)
         If Sifra <> "" Then
@@ -171,6 +172,7 @@ Partial Public Class PrijenosniceForm
                 e.Cancel = True
             End If
             f.Close()
+            f.Dispose()
         End If
         cPartner.Dispose()
     End Sub
