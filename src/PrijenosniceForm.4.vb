@@ -32,7 +32,12 @@ Partial Public Class PrijenosniceForm
     End Sub
 
     Private Sub HandleCallBackComboi(rezult As IAsyncResult)
-
+        Dim theDel As ComboDelegat = CType(rezult.AsyncState, ComboDelegat)
+        Try
+            theDel.EndInvoke(rezult)
+        Catch ex As Exception
+            System.Diagnostics.Trace.WriteLine(ex.ToString)
+        End Try
     End Sub
 
 
@@ -207,7 +212,12 @@ Partial Public Class PrijenosniceForm
         DocFrm.Vrsta = 2
         DocFrm.DocID = MatID
         DocFrm.SetDocCallback = AddressOf UploadIztempCallback
-        DocFrm.ShowDialog()
+        Try
+            DocFrm.ShowDialog()
+        Finally
+            DocFrm.Dispose()
+            SetHourGlass(False)
+        End Try
 
 
     End Sub
@@ -445,6 +455,7 @@ Partial Public Class PrijenosniceForm
                 Exit Sub
             End If
         Catch ex As Exception
+            client.Abort()
             WarningMessage(ex.ToString)
             Exit Sub
         End Try
@@ -533,6 +544,7 @@ Partial Public Class PrijenosniceForm
                 Exit Sub
             End If
         Catch ex As Exception
+            client.Abort()
             MsgBox(ex.ToString)
             Exit Sub
         End Try
