@@ -533,7 +533,7 @@ Partial Public Class PrijenosniceForm
         Dim firma As DevExpress.XtraPrinting.TextBrick = e.Graph.DrawString(GetFirma.FirmaIme, Color.Black, New RectangleF(0, 0, 150, 25), DevExpress.XtraPrinting.BorderSide.None)
         firma.Font = New Font("Tahoma", 8.25, FontStyle.Regular)
 
-        NazivDesc.StringFormat = New DevExpress.XtraPrinting.BrickStringFormat(StringAlignment.Near)
+        firma.StringFormat = New DevExpress.XtraPrinting.BrickStringFormat(StringAlignment.Near)
     End Sub
 
     Private Sub btnServisi_Click(sender As Object, e As EventArgs) Handles btnServisi.Click
@@ -614,14 +614,16 @@ Partial Public Class PrijenosniceForm
     End Sub
 
     Private Sub btnExportDeklaracijaCSV_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnExportDeklaracijaCSV.ItemClick
-        ' InputBox returns an empty string on Cancel, and the export still runs with that value.
+        ' InputBox returns an empty string on Cancel, and the export is then skipped.
         Dim TKMnovi As String = InputBox("Unesite broj TKM/TKV", "lorneTra-EDI", "1")
+        If TKMnovi = "" Then Return
         classServisiRM.Servis_ExportDeklaracijaCSV(Me.GVZag.GetFocusedRowCellValue(colRMZ_ID), False, _vrstaDokumenta, TKMnovi, False)
     End Sub
 
     Private Sub btnExportKolicinskeDeklaracijeCSV_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnExportKolicinskeDeklaracijeCSV.ItemClick
-        ' InputBox returns an empty string on Cancel, and the export still runs with that value.
+        ' InputBox returns an empty string on Cancel, and the export is then skipped.
         Dim TKMnovi As String = InputBox("Unesite broj TKM/TKV", "lorneTra-EDI", "1")
+        If TKMnovi = "" Then Return
         classServisiRM.Servis_ExportDeklaracijaCSV(Me.GVZag.GetFocusedRowCellValue(colRMZ_ID), True, _vrstaDokumenta, TKMnovi, False)
     End Sub
 
