@@ -219,7 +219,7 @@ Partial Public Class PrijenosniceForm
 
         ' Without a focused data row there is no header to attach a line to, so the method leaves
         ' silently.
-        If GVZag.FocusedRowHandle = GridControl.InvalidRowHandle Or GVZag.FocusedRowHandle = GridControl.AutoFilterRowHandle Then Exit Sub
+        If GVZag.FocusedRowHandle < 0 Then Exit Sub
         ' A non-zero colX on the header blocks adding lines, with message 1060.
         If GVZag.GetFocusedRowCellValue(colX) <> 0 Then
             WarningMessage(LR(1060, -1)) ' "Morate otkazati izmjenu trenutnog zaglavlja prije dodavanja nove stavke !")
