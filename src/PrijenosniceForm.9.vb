@@ -73,10 +73,15 @@ Partial Public Class PrijenosniceForm
                                 ' gone.
                                 myFasRowIndex = GVSta.FocusedRowHandle
 
-                                classRMSta.DeletePrijenosnicaStavka(itemId)
-
+                                Dim delRows As New System.Collections.Generic.List(Of System.Data.DataRow)
                                 For Each myRowHandle In GVSta.GetSelectedRows
-                                    dtSta.Rows.Remove(GVSta.GetDataRow(myRowHandle))
+                                    itemId = GVSta.GetRowCellValue(myRowHandle, colRMS_ID)
+                                    classRMSta.DeletePrijenosnicaStavka(itemId)
+                                    delRows.Add(GVSta.GetDataRow(myRowHandle))
+                                Next
+
+                                For Each delRow As System.Data.DataRow In delRows
+                                    dtSta.Rows.Remove(delRow)
                                 Next
 
                                 GCSta.RefreshDataSource()
