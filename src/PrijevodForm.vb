@@ -51,7 +51,7 @@ Public Class PrijevodForm
     Private Sub btnSnimi_Click(sender As Object, e As EventArgs) Handles btnSnimi.Click
         ' Empty old text sends nothing and shows no message.
         If txtPrevediIz.Text <> "" Then
-            If Not (Vrsta <= 1 And Vrsta >= 6) OrElse txtPrevediU.Text <> "" Then
+            If (Vrsta >= 1 And Vrsta <= 6) OrElse txtPrevediU.Text <> "" Then
                 Dim wcfSifrarnici As New CloudSifrarnici2.CloudSifrarnici2Client
                 Dim vMsg As String = ""
                 wcfSifrarnici.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
@@ -60,6 +60,7 @@ Public Class PrijevodForm
                 Try
                     vMsg = wcfSifrarnici.Artikli_PromjeniNaziv(gFirmaGUID, txtPrevediIz.Text, txtPrevediU.Text, Me.Vrsta, Me.Prijenos)
                     If Not String.IsNullOrEmpty(vMsg) Then
+                        wcfSifrarnici.Close()
                         WarningMessage(vMsg)
                         Return
                     Else
@@ -67,6 +68,7 @@ Public Class PrijevodForm
                     End If
                 Catch ex As Exception
                     ' Service failures are reported here and not rethrown.
+                    wcfSifrarnici.Abort()
                     GlobalServiceMessage("PrijevodForm-Snimi", ex.ToString)
                 End Try
             End If
