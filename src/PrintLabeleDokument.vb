@@ -374,8 +374,8 @@ Public Class PrintLabeleDokument
                 ar = .GetDataRow(i)
 
                 If .IsRowSelected(i) = True Then
-                    ' Each DataRow value is converted to String implicitly. A DBNull in any of
-                    ' these columns throws here, and the remaining ticked rows are not printed.
+                    ' Each DataRow value is converted to String implicitly. A DBNull in the document,
+                    ' date, type or partner column throws here, and the remaining ticked rows are not printed.
                     myDok = ar("RMZ_DOK")
                     ' The date becomes text in the current culture's format, and that text is what
                     ' the report receives.
@@ -383,9 +383,9 @@ Public Class PrintLabeleDokument
                     myVrstaDokumenta = ar("RMZ_VD")
                     myKupacID = ar("RMZ_PARTNER")
                     myVrstaDokumenta = ar("RMZ_VD")
-                    myPrimalac = ar("PRIMALACNAZIV")
-                    myObrJed = ar("OBRJEDNAZIV")
-                    myNacinIsporuka = ar("ISPORUKA_NACIN")
+                    myPrimalac = NullToPrazno(ar("PRIMALACNAZIV"))
+                    myObrJed = NullToPrazno(ar("OBRJEDNAZIV"))
+                    myNacinIsporuka = NullToPrazno(ar("ISPORUKA_NACIN"))
 
                     Dim rpt As DevExpress.XtraReports.IReport = Nothing
                     ' Layout values are read from the controls on every pass, so all labels in one
@@ -412,6 +412,7 @@ Public Class PrintLabeleDokument
                     ' Print sends each label straight to the default printer with no dialog or
                     ' preview, one job per ticked row.
                     printTool.Print()
+                    CType(rpt, IDisposable).Dispose()
                 End If
             Next
         End With
