@@ -38,9 +38,10 @@ Public Class PrometReport
                     If Not String.IsNullOrWhiteSpace(stErrorBL) Then
                         WarningMessage(stErrorBL)
                     End If
-                    service.Close()
                 Catch exc As Exception
                     GlobalServiceMessage("PrometReport-Kupci", exc.ToString)
+                Finally
+                    If service.State = System.ServiceModel.CommunicationState.Faulted Then service.Abort() Else service.Close()
                 End Try
 
                 txtTitle.Text = LR(515, -1).ToUpper
@@ -123,7 +124,7 @@ Public Class PrometReport
 
         FixedResursi()
         ' After an error text, Izvjestaji1 keeps its previous content and none of MyData is shown.
-        If String.IsNullOrWhiteSpace(stErrorBL) Then
+        If String.IsNullOrWhiteSpace(stErrorBL) AndAlso MyData.Tables.Contains("Promet") Then
             ' Only period 0 is sorted here. Other periods keep the row order the service returned.
             If iPeriod = 0 Then
                 Dim dv As New DataView(MyData.Tables("Promet"))
