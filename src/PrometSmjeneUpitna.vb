@@ -165,6 +165,7 @@ Public Class PrometSmjeneUpitna
         End If
         Dim myReportPrintTool As ReportPrintTool = New ReportPrintTool(cReport, False)
         myReportPrintTool.ShowRibbonPreview()
+        SetHourGlass(False)
 
     End Sub
 
@@ -366,11 +367,11 @@ Public Class PrometSmjeneUpitna
     End Sub
 
     ''' <summary>
-    ''' Choosing one register forces the register filter on and locks it, so that register's number
+    ''' In a retail warehouse, choosing one register forces the register filter on and locks it, so that register's number
     ''' reaches the report. Going back to 255 only unlocks the box and leaves it checked.
     ''' </summary>
     Private Sub LookupKasa_EditValueChanged(sender As Object, e As EventArgs) Handles LookupKasa.EditValueChanged
-        If Not isLoading Then
+        If Not isLoading AndAlso myVS = VrsteSkladista.MaloprodajnoSkladiste Then
             If LookupKasa.EditValue <> 255 Then
                 ceSamoSaKase.Checked = True
                 ceSamoSaKase.Enabled = False
