@@ -62,7 +62,7 @@ Public Class PromjenaOpisaUpitna
                 myMessage = xWs.Obrt_Update(gFirmaGUID, myOBRT_ID, myOPIS)
             Catch ex As Exception
                 myMessage = ex.Message
-                xWs.Close()
+                xWs.Abort()
             End Try
 
             ' An empty reply means success. The first non-empty reply stops the loop, but
