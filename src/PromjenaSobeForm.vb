@@ -86,8 +86,10 @@ Public Class PromjenaSobeForm
             If strErrorMessage <> "" Then WarningMessage("PromjenaSobeForm-Promjeni: " & strErrorMessage) : Exit Sub
 
         Catch Exc As System.Net.WebException
+            CLOUD.Abort()
             GlobalServiceMessage("PromjenaSobeForm-Promjeni", Exc.ToString) : Exit Sub
         Catch ex As Exception
+            CLOUD.Abort()
             WarningMessage("PromjenaSobeForm-Promjeni: " & ex.ToString) : Exit Sub
         End Try
 
