@@ -287,14 +287,14 @@ Public Class PutniVozilaTeretniForm
     Private Sub Brisi()
         ' Če brisi button uopšte enabled | ＃1 Record PREVIEW | ＃2 Yellow Record COMPLETELY Filtered | ⓷ New Record
         If btnBrisi.Enabled Then
-            ' Integer.MinValue is the grid's invalid handle (no focused row). NewItemRowHandle is
-            ' the new-item row. Neither has a data row to delete.
-            If Not (GView.FocusedRowHandle = Integer.MinValue Or GView.FocusedRowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle) Then
+            ' Negative handles (no focused row, the new-item row, the auto-filter row and group
+            ' rows) have no data row to delete.
+            If GView.FocusedRowHandle >= 0 Then
                 Dim myError As String = ""
                 Dim myBroj As String = GView.GetRowCellValue(GView.FocusedRowHandle, colPV_BROJ)
                 Dim myDatum As Date = GView.GetRowCellValue(GView.FocusedRowHandle, colPV_DATUM)
 
-                myRowIndex = 0
+                myRowIndex = GView.FocusedRowHandle
                 ' Only a row with a number goes through classPutniVozilaTeretni.Brisi. An empty
                 ' return string means success.
                 If myBroj <> "" Then
@@ -481,12 +481,11 @@ Public Class PutniVozilaTeretniForm
     End Sub
 
     Private Sub RacunajMasu()
-        ' An empty input is written back as 0 with two decimals, so the sum always has two
-        ' operands.
-        If txtPV_SJEDISTA.Text = "" Then txtPV_SJEDISTA.Text = FormatNumber(0, 2)
-        If txtPV_NOSIVOST.Text = "" Then txtPV_NOSIVOST.Text = FormatNumber(0, 2)
-        ' Non-numeric text in either field makes CDec throw. Parsing and formatting both follow
-        ' the current culture: 2 and 3.5 give 5.50.
+        ' An empty or non-numeric input is written back as 0 with two decimals, so the sum always
+        ' has two operands.
+        If Not IsNumeric(txtPV_SJEDISTA.Text) Then txtPV_SJEDISTA.Text = FormatNumber(0, 2)
+        If Not IsNumeric(txtPV_NOSIVOST.Text) Then txtPV_NOSIVOST.Text = FormatNumber(0, 2)
+        ' Parsing and formatting both follow the current culture: 2 and 3.5 give 5.50.
         txtPV_UKUPNAMASA.Text = CDec(txtPV_SJEDISTA.Text) + CDec(txtPV_NOSIVOST.Text)
         txtPV_UKUPNAMASA.Text = FormatNumber(txtPV_UKUPNAMASA.Text, 2)
     End Sub
