@@ -20,6 +20,7 @@ Public Class REALRekapitulacijaReport
                 Exit Sub
             End If
         Catch ex As Exception
+            CloudReal.Abort()
             modPomocneFunkcije.GlobalServiceMessage("ReportF2", ex.ToString)
             Exit Sub
         End Try
