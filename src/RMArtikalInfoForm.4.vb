@@ -321,6 +321,7 @@ Partial Public Class RMArtikalInfoForm
             DT = DirectCast(GControl.DataSource, DataTable)
             imeFajla = "StanjeSkladista"
         Else
+            If GCNabavka.DataSource Is Nothing Then Exit Sub
             DT = DirectCast(GCNabavka.DataSource, DataTable)
             imeFajla = "Nabavka"
         End If
@@ -336,6 +337,7 @@ Partial Public Class RMArtikalInfoForm
         If JeLiGornji Then
             DT = DirectCast(GControl.DataSource, DataTable).Copy
         Else
+            If GCNabavka.DataSource Is Nothing Then Exit Sub
             DT = DirectCast(GCNabavka.DataSource, DataTable).Copy
         End If
         Dim XL As New ExportToExcelForm
