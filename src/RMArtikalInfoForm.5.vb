@@ -92,14 +92,14 @@ Partial Public Class RMArtikalInfoForm
 
     ''' <summary>
     ''' Hint text for the supply grid. For RMZ_PARTNER it is the Naziv of the partner found by the
-    ''' cell's code, passed as it stands. Other columns keep their display text.
+    ''' cell's code, blank for an empty cell. Other columns keep their display text.
     ''' </summary>
     Private Function GetCellHintText2(ByVal view As DevExpress.XtraGrid.Views.Grid.GridView, _
                                      ByVal rowHandle As Integer, _
                                      ByVal column As DevExpress.XtraGrid.Columns.GridColumn) As String
         Dim vrddt As String = view.GetRowCellDisplayText(rowHandle, column)
         If column.FieldName = "RMZ_PARTNER" Then
-            Dim partnerCode As String = CStr(view.GetRowCellValue(rowHandle, colRMZ_PARTNER))
+            Dim partnerCode As String = NullToPrazno(view.GetRowCellValue(rowHandle, colRMZ_PARTNER))
             Dim partner As New classPartneri(partnerCode)
             vrddt = partner.Naziv
             partner.Dispose()
