@@ -33,6 +33,7 @@ Public Class RMArtikalInfoProdajaNabavkaMjeseci
             ' After a failed call ds is still the empty DataSet created above. Tables.Count is
             ' then 0, so the table is skipped and the memo stays empty.
             GlobalServiceMessage("ArtikalInfo_prodajaNabavka_" & System.Reflection.MethodBase.GetCurrentMethod.Name, ex.ToString)
+            ima.Abort()
         End Try
 
 
@@ -52,13 +53,13 @@ Public Class RMArtikalInfoProdajaNabavkaMjeseci
         ' Prodaja and Nabava.
         If ds.Tables.Count = 2 Then
             ' Keeps only this item's rows, sorted by KLJUC, the year-month key.
-            Dva = New DataView(ds.Tables("Prodaja"), "RMS_SIFRA='" & zaSifru & "'", "KLJUC", DataViewRowState.CurrentRows)
+            Dva = New DataView(ds.Tables("Prodaja"), "RMS_SIFRA='" & zaSifru.Replace("'", "''") & "'", "KLJUC", DataViewRowState.CurrentRows)
             tblDva = New DataTable("Prodaja")
             tblDva = Dva.ToTable
             ' Rows.Find needs KLJUC as the primary key. Each KLJUC must occur once and be non-null
             ' for this item, otherwise setting the key throws.
             tblDva.PrimaryKey = {tblDva.Columns("KLJUC")}
-            Tri = New DataView(ds.Tables("Nabava"), "RMS_SIFRA='" & zaSifru & "'", "KLJUC", DataViewRowState.CurrentRows)
+            Tri = New DataView(ds.Tables("Nabava"), "RMS_SIFRA='" & zaSifru.Replace("'", "''") & "'", "KLJUC", DataViewRowState.CurrentRows)
             tblTri = New DataTable("Nabava")
             tblTri = Tri.ToTable
             tblTri.PrimaryKey = {tblTri.Columns("KLJUC")}
