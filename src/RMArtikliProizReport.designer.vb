@@ -476,7 +476,7 @@ Partial Public Class RMArtikliProizReport
         'fldGrupa1
         '
         Me.fldGrupa1.BackColor = System.Drawing.Color.Gainsboro
-        Me.fldGrupa1.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "UlaziIzlazi.GRUPA1")})
+        Me.fldGrupa1.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ArtProizvDT.GRUPA1")})
         Me.fldGrupa1.Font = New System.Drawing.Font("Tahoma", 7.0!)
         Me.fldGrupa1.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 0.0!)
         Me.fldGrupa1.Name = "fldGrupa1"
@@ -648,7 +648,7 @@ Partial Public Class RMArtikliProizReport
         '
         'XrLabel2
         '
-        Me.XrLabel2.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "UlaziIzlazi.GRUPA2")})
+        Me.XrLabel2.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ArtProizvDT.GRUPA2")})
         Me.XrLabel2.Font = New System.Drawing.Font("Tahoma", 7.0!, System.Drawing.FontStyle.Bold)
         Me.XrLabel2.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 0.0!)
         Me.XrLabel2.Name = "XrLabel2"
@@ -805,7 +805,7 @@ Partial Public Class RMArtikliProizReport
         '
         'XrLabel3
         '
-        Me.XrLabel3.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "UlaziIzlazi.GRUPA3")})
+        Me.XrLabel3.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ArtProizvDT.GRUPA3")})
         Me.XrLabel3.Font = New System.Drawing.Font("Tahoma", 7.0!, System.Drawing.FontStyle.Underline)
         Me.XrLabel3.LocationFloat = New DevExpress.Utils.PointFloat(21.35417!, 0.0!)
         Me.XrLabel3.Name = "XrLabel3"
@@ -961,7 +961,7 @@ Partial Public Class RMArtikliProizReport
         '
         'XrLabel4
         '
-        Me.XrLabel4.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "UlaziIzlazi.GRUPA4")})
+        Me.XrLabel4.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ArtProizvDT.GRUPA4")})
         Me.XrLabel4.Font = New System.Drawing.Font("Tahoma", 7.0!, System.Drawing.FontStyle.Italic)
         Me.XrLabel4.LocationFloat = New DevExpress.Utils.PointFloat(39.4097!, 0.0!)
         Me.XrLabel4.Name = "XrLabel4"
@@ -1560,7 +1560,7 @@ Partial Public Class RMArtikliProizReport
         '
         'XrLabel1
         '
-        Me.XrLabel1.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "UlaziIzlazi.GRUPA5")})
+        Me.XrLabel1.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ArtProizvDT.GRUPA5")})
         Me.XrLabel1.Font = New System.Drawing.Font("Tahoma", 7.0!)
         Me.XrLabel1.LocationFloat = New DevExpress.Utils.PointFloat(39.4097!, 0.0!)
         Me.XrLabel1.Name = "XrLabel1"
