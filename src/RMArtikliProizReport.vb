@@ -83,10 +83,12 @@ Partial Public Class RMArtikliProizReport
                 memStr.Dispose()
             End If
         Catch ex As CommunicationException
+            konektor.Abort()
             GlobalWebServiceMessage()
             SetHourGlass(False)
             Exit Sub
         Catch ex As Exception
+            konektor.Abort()
             GlobalServiceMessage(NameOf(RMArtikliProizReport), ex.ToString)
             SetHourGlass(False)
             Exit Sub
@@ -183,7 +185,9 @@ Partial Public Class RMArtikliProizReport
 
         ' Copy gives the report its own table, so disposing DTSource below does not take the bound
         ' data with it. The table name must match the DataMember.
-        Me.DataSource = DTSource.Tables("ArtProizvDT").Copy
+        If DTSource.Tables.Contains("ArtProizvDT") Then
+            Me.DataSource = DTSource.Tables("ArtProizvDT").Copy
+        End If
         Me.DataMember = "ArtProizvDT"
 
         SetHourGlass(False)
