@@ -152,7 +152,7 @@ Partial Class RMCitaciForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.CancelButton = Me.btnBrowse
+        Me.CancelButton = Me.btnIzlaz
         Me.ClientSize = New System.Drawing.Size(729, 268)
         Me.Controls.Add(Me.btnPrihvati)
         Me.Controls.Add(Me.btnIzlaz)
