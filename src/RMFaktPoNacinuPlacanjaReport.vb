@@ -21,6 +21,7 @@ Public Class RMFaktPoNacinuPlacanjaReport
             dsIzvjestaj = proxy.Fakture_PrometPoNacinuPlacanja(gFirmaGUID, odDatuma, doDatuma, nizSkladista, Grupa, Nula_BezDnevne)
             proxy.Close()
         Catch ex As Exception
+            proxy.Abort()
             GlobalServiceMessage("RMFaktPoNacinuPlacanjaReport", ex.ToString)
             Exit Sub
         End Try
