@@ -58,9 +58,11 @@ Partial Public Class RMFaktura
                 End If
                 FRM.Close()
             Catch ex As System.Net.WebException
+                FRM.Abort()
                 modPomocneFunkcije.GlobalWebServiceMessage()
                 Exit Sub
             Catch ex As System.Exception
+                FRM.Abort()
                 modPomocneFunkcije.GlobalServiceMessage("RMFaktura", ex.ToString)
                 Exit Sub
             End Try
@@ -357,7 +359,7 @@ Partial Public Class RMFaktura
         If PodVD = "Normalna faktura" Then
             lblFakturirao.Text = LR(1533)
             lblDPO.Text = LR(933) & ":"
-            lblFiskalni.Text = "BF:" & DS.Tables("Faktura").Rows(0).Item("FISKLANI_ISJECAK")
+            If DS.Tables("Faktura").Rows.Count > 0 Then lblFiskalni.Text = "BF:" & DS.Tables("Faktura").Rows(0).Item("FISKLANI_ISJECAK")
         ElseIf PodVD = "Avansna faktura" Then
             lblFakturirao.Text = LR(1533)
             lblDPO.Text = LR(933) & ":"
@@ -504,7 +506,7 @@ Partial Public Class RMFaktura
             Me.lblPreuzeo.Text = LR(917)
         End If
 
-        Me.lblFakturirao2.Text = NullToPrazno(DS.Tables("Faktura").Rows(0).Item("JUZER"))
+        If DS.Tables("Faktura").Rows.Count > 0 Then Me.lblFakturirao2.Text = NullToPrazno(DS.Tables("Faktura").Rows(0).Item("JUZER"))
         Me.lblOvlastena2.Text = GetFirma.Direktor
 
         Me.lblKorisnik.Text = "lorneTra Cloud korisnik:" & GetFirma.FirmaIme
@@ -911,6 +913,7 @@ Partial Public Class RMFaktura
             Dim Message As String = ""
             Dim Sadrzaj() As Byte = Nothing
             Sadrzaj = CDM.DownloadDocument(gFirmaGUID, "Secure\" & "potpis_pecat" & ".png", Message)
+            CDM.Close()
             If Sadrzaj IsNot Nothing AndAlso Message = "" Then
                 Dim MemoryStream As New MemoryStream(Sadrzaj)
                 MemoryStream.Position = 0
