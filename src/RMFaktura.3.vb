@@ -95,19 +95,31 @@ Partial Public Class RMFaktura
 
 
     End Sub
+    Private ptNapomena As Nullable(Of PointF)
+    Private bTrosarina As Boolean
+
     Private Sub GFNaslovi_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles GFNaslovi.BeforePrint
+
+        If Not ptNapomena.HasValue Then
+            ptNapomena = fldNapomena.LocationF
+            bTrosarina = lblTrosarina.Visible
+        End If
 
         Dim decUplata As Decimal = Convert.ToDecimal(GetCurrentColumnValue("UPLATA"))
         Dim isTrosarina As Boolean = Convert.ToBoolean(GetCurrentColumnValue("BEZTROSARINE"))
 
-        ' Either no payment or the gross flag hides both the amount paid and the amount due. This
-        ' handler never sets them visible again.
+        ' Either no payment or the gross flag hides both the amount paid and the amount due. Otherwise
+        ' they are shown.
         If (decUplata = 0) Or (isBruto = True) Then
             sumUplata.Visible = False
             lbsUplata.Visible = False
             sumZaPlatiti.Visible = False
             lbsZaPlatiti.Visible = False
         Else
+            sumUplata.Visible = True
+            lbsUplata.Visible = True
+            sumZaPlatiti.Visible = True
+            lbsZaPlatiti.Visible = True
         End If
 
         If isTrosarina = True Then
@@ -120,6 +132,13 @@ Partial Public Class RMFaktura
             ' The note moves to the left edge, on the row where the excise label was.
             fldNapomena.LocationF = New Point(0, lblTrosarina.LocationF.Y)
         Else
+            lblTrosarina.Visible = bTrosarina
+            sumTrosarina.Visible = bTrosarina
+
+            lblPrelevman.Visible = bTrosarina
+            sumPrelevman.Visible = bTrosarina
+
+            fldNapomena.LocationF = ptNapomena.Value
         End If
 
     End Sub
