@@ -56,9 +56,11 @@ Partial Public Class RMFakturaJUR
                 ' The client is closed only after a successful call.
                 CloudClient.Close()
             Catch ex As System.Net.WebException
+                CloudClient.Abort()
                 GlobalWebServiceMessage()
                 Return
             Catch ex As Exception
+                CloudClient.Abort()
                 GlobalServiceMessage("RMFaktura", ex.ToString)
                 Return
             End Try
@@ -399,7 +401,7 @@ Partial Public Class RMFakturaJUR
             lblPreuzeo.Text = LR(917)
         End If
 
-        lblFakturirao2.Text = NullToPrazno(RMIzvDS.Tables("Faktura").Rows(0).Item("JUZER"))
+        lblFakturirao2.Text = If(RMIzvDS.Tables("Faktura").Rows.Count > 0, NullToPrazno(RMIzvDS.Tables("Faktura").Rows(0).Item("JUZER")), String.Empty)
         lblOvlastena2.Text = GetFirma().Direktor
         lblKorisnik.Text = "lorneTra Cloud korisnik:" & GetFirma().FirmaIme
         lblPNB.Text = LR(699) & ": "
