@@ -4,6 +4,9 @@ Imports DevExpress.XtraReports.UI
 Partial Public Class RMFakturaJUR
     Inherits DevExpress.XtraReports.UI.XtraReport
 
+    Private napomenaLocationF As Nullable(Of System.Drawing.PointF)
+    Private trosarinaVisible As Boolean
+
     Private Function GetBarKodNiz(Sifra As String) As String
         Dim ReturnValue As String = String.Empty
         Dim dt_barkodovi As New DataTable("Barkodovi")
@@ -96,13 +99,22 @@ Partial Public Class RMFakturaJUR
     Private Sub GFNaslovi_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles GFNaslovi.BeforePrint
         Dim UplataPU0 As Decimal = Convert.ToDecimal(GetCurrentColumnValue("UPLATA"))
         Dim BezTr As Boolean = Convert.ToBoolean(GetCurrentColumnValue("BEZTROSARINE"))
-        ' With no payment received, the payment and amount-due lines are hidden. Nothing here
-        ' makes them visible again.
+        ' With no payment received, the payment and amount-due lines are hidden. Otherwise they
+        ' are shown.
         If UplataPU0 = 0 Then
             sumUplata.Visible = False
             lbsUplata.Visible = False
             sumZaPlatiti.Visible = False
             lbsZaPlatiti.Visible = False
+        Else
+            sumUplata.Visible = True
+            lbsUplata.Visible = True
+            sumZaPlatiti.Visible = True
+            lbsZaPlatiti.Visible = True
+        End If
+        If Not napomenaLocationF.HasValue Then
+            napomenaLocationF = fldNapomena.LocationF
+            trosarinaVisible = lblTrosarina.Visible
         End If
 
         If BezTr Then
@@ -113,6 +125,12 @@ Partial Public Class RMFakturaJUR
             ' Moves the note up to where the excise label sat, so the hidden excise lines leave no
             ' gap.
             fldNapomena.LocationF = New Point(0, CInt(lblTrosarina.LocationF.Y))
+        Else
+            lblTrosarina.Visible = trosarinaVisible
+            sumTrosarina.Visible = trosarinaVisible
+            lblPrelevman.Visible = trosarinaVisible
+            sumPrelevman.Visible = trosarinaVisible
+            fldNapomena.LocationF = napomenaLocationF.Value
         End If
     End Sub
 
