@@ -27,15 +27,18 @@ Public Class RMFakturaNalogBlagajni
             'Get web service object
             Ds1 = WebServis.PrintFaktura_NalogBlagajni(gFirmaGUID, ZagID, error_msg)
             If error_msg <> "" Then
+                WebServis.Abort()
                 GlobalServiceMessage("RMFakturaNalogBlagajni", error_msg)
                 Exit Sub
             End If
             'Close web service 
             WebServis.Close()
         Catch webexc As Net.WebException
+            WebServis.Abort()
             GlobalWebServiceMessage()
             Exit Sub
         Catch exc As Exception
+            WebServis.Abort()
             GlobalServiceMessage("RMFakturaNalogBlagajni", exc.ToString)
             Exit Sub
         End Try
