@@ -27,7 +27,9 @@ Partial Public Class RMFakturaUCD
             dsFaktura = ServisRM.PrintFaktura_UCD(gFirmaGUID, FazID, strSortByEncrypted)
             ServisRM.Close()
         Catch ex As Exception
-            ex.ToString()
+            ServisRM.Abort()
+            GlobalServiceMessage("RMFakturaUCD", ex.ToString)
+            Exit Sub
         End Try
 
         Dim i, j As Integer
@@ -149,11 +151,11 @@ Partial Public Class RMFakturaUCD
             dsFaktura.Tables("Faktura").Rows(i).Item("DODATNIOPIS") = strDodatniOpis
         Next
 
-        If PodVD = "Normalna faktura" Then
+        If PodVD = "Normalna faktura" AndAlso dsFaktura.Tables("Faktura").Rows.Count > 0 Then
             Me.lblFiskalni.Text = "BF:" & dsFaktura.Tables("Faktura").Rows(0).Item("FISKLANI_ISJECAK")
         ElseIf PodVD = "Avansna faktura" Then
             Me.lblFiskalni.Text = String.Empty
-        ElseIf PodVD = "Reklamirana faktura" Then
+        ElseIf PodVD = "Reklamirana faktura" AndAlso dsFaktura.Tables("Faktura").Rows.Count > 0 Then
             Me.lblFiskalni.Text = "BF:" & dsFaktura.Tables("Faktura").Rows(0).Item("KO") & "  RF:" & dsFaktura.Tables("Faktura").Rows(0).Item("FISKLANI_ISJECAK")
         Else : Me.lblFiskalni.Text = String.Empty
         End If
@@ -216,7 +218,7 @@ Partial Public Class RMFakturaUCD
         Me.lblFakturirao.Text = LR(1533)
         Me.lblOvlastena.Text = LR(2238)
         Me.lblPreuzeo.Text = LR(2033)
-        Me.lblFakturirao2.Text = NullToPrazno(dsFaktura.Tables("Faktura").Rows(0).Item("JUZER"))
+        If dsFaktura.Tables("Faktura").Rows.Count > 0 Then Me.lblFakturirao2.Text = NullToPrazno(dsFaktura.Tables("Faktura").Rows(0).Item("JUZER"))
         Me.lblOvlastena2.Text = GetFirma().Direktor
         Me.lblKorisnik.Text = "lorneTra Cloud korisnik:" & GetFirma().FirmaIme
 
@@ -337,6 +339,7 @@ Partial Public Class RMFakturaUCD
             End Try
 
         ElseIf ParMemo = "1" Then
+            mySklad.Dispose()
             Me.GHLogo.Visible = False
             Me.GFLogo.Visible = False
             Me.GHRTF.Visible = False
@@ -360,6 +363,7 @@ Partial Public Class RMFakturaUCD
                 mySklad.Dispose()
             End If
         ElseIf ParMemo = "2" Then
+            mySklad.Dispose()
             Dim dV As Decimal = 0
             Me.GHLogo.Visible = True
             Me.GFLogo.Visible = True
