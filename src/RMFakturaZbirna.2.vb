@@ -8,6 +8,9 @@ Imports DevExpress.XtraPrinting.BarCode
 Partial Public Class RMFakturaZbirna
     Inherits DevExpress.XtraReports.UI.XtraReport
 
+    Private ptNapomena As Nullable(Of PointF)
+    Private bTrosarina As Boolean
+
     Private Function GetMjestoIzdavanja(ByVal Konto As Int16) As String
         Dim mjestoIzdavanja As String = String.Empty
         Dim sklad As New classSklad(Konto)
@@ -63,6 +66,10 @@ Partial Public Class RMFakturaZbirna
     Private Sub GFNaslovi_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles GFNaslovi.BeforePrint
         Dim uplata As Decimal = Convert.ToDecimal(GetCurrentColumnValue("UPLATA"))
         Dim beztrosarine As Boolean = Convert.ToBoolean(GetCurrentColumnValue("BEZTROSARINE"))
+        If Not ptNapomena.HasValue Then
+            ptNapomena = fldNapomena.LocationF
+            bTrosarina = lblTrosarina.Visible
+        End If
 
         ' Payment rows show only when there is a deposit, and never when MyVrsta is 2.
         If uplata = 0 OrElse MyVrsta = 2 Then
@@ -85,6 +92,12 @@ Partial Public Class RMFakturaZbirna
 
             ' Moves the note up to the hidden excise label's height so no blank gap is left.
             fldNapomena.LocationF = New Point(0, CInt(lblTrosarina.LocationF.Y))
+        Else
+            lblTrosarina.Visible = bTrosarina
+            sumTrosarina.Visible = bTrosarina
+            lblPrelevman.Visible = bTrosarina
+            sumPrelevman.Visible = bTrosarina
+            fldNapomena.LocationF = ptNapomena.Value
         End If
     End Sub
 
