@@ -54,10 +54,12 @@ Partial Public Class RMFakturaZbirna
             End If
 
         Catch ex As Net.WebException
+            AppCloud.Abort()
             GlobalWebServiceMessage()
             Exit Sub
 
         Catch ex As Exception
+            AppCloud.Abort()
             GlobalServiceMessage("RMFakturaZbirna", ex.ToString)
             Exit Sub
         End Try
@@ -669,6 +671,9 @@ Partial Public Class RMFakturaZbirna
         sValue = ""
         sPrint = sPrint & "Stopa     %        Osnovica        PDV" & vbNewLine
 
+        Dim dKursRekap As Decimal = 1
+        If ParDok = "3" Then dKursRekap = KursUEvro
+
         For CBred = 0 To Izvjestaji1.Tables("Porezi").Rows.Count - 1
             sValue = Izvjestaji1.Tables("Porezi").Rows(CBred)("RMS_TARIFA")
             sPrint = sPrint & sValue
@@ -677,15 +682,17 @@ Partial Public Class RMFakturaZbirna
 
             If Not isEUR Then
                 sValue = Izvjestaji1.Tables("Porezi").Rows(CBred)("Osnovica")
+                If ParDok = "3" Then sValue = FormatNumber(Izvjestaji1.Tables("Porezi").Rows(CBred)("Osnovica") / dKursRekap, 2)
             Else
-                sValue = FormatNumber(Izvjestaji1.Tables("Porezi").Rows(CBred)("Osnovica") / 1.95583D, 2)
+                sValue = FormatNumber(Izvjestaji1.Tables("Porezi").Rows(CBred)("Osnovica") / 1.95583D / dKursRekap, 2)
             End If
             sPrint = sPrint & sValue.PadLeft(16)
 
             If Not isEUR Then
                 sValue = Izvjestaji1.Tables("Porezi").Rows(CBred)("Porez")
+                If ParDok = "3" Then sValue = FormatNumber(Izvjestaji1.Tables("Porezi").Rows(CBred)("Porez") / dKursRekap, 2)
             Else
-                sValue = FormatNumber(Izvjestaji1.Tables("Porezi").Rows(CBred)("Porez") / 1.95583D, 2)
+                sValue = FormatNumber(Izvjestaji1.Tables("Porezi").Rows(CBred)("Porez") / 1.95583D / dKursRekap, 2)
             End If
             sPrint = sPrint & sValue.PadLeft(11) & vbNewLine
         Next
