@@ -49,10 +49,13 @@ Public Class RMFaktureOtplatniReport
                 End If
 
             Catch ex As Exception
+                BL.Abort()
                 WarningMessage(ex.Message)
                 Exit Sub
             End Try
 
+        Else
+            BL.Abort()
         End If
 
         Try
