@@ -42,6 +42,7 @@ Public Class RMGarancija
 
             BlaguajnaLocationksaServisnaKlasa.Close()
         Catch ex As Exception
+            BlaguajnaLocationksaServisnaKlasa.Abort()
             MsgBox(ex.ToString)
             ' On failure the error is shown and the constructor returns before any table is added
             ' to RmIzvjestaji1.
