@@ -28,7 +28,8 @@ Public Class RMInvListaReport
                 Exit Sub
             End If
         Catch ex As Exception
-            WarningMessage(cstError)
+            bp.Abort()
+            WarningMessage(ex.Message)
             Exit Sub
         End Try
 
