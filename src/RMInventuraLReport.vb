@@ -54,6 +54,7 @@ Public Class RMInventuraLReport
             End If
 
         Catch ex As Exception
+            xRMStavke.Abort()
             WarningMessage(ex.Message)
             Exit Sub
 
@@ -211,7 +212,7 @@ Public Class RMInventuraLReport
         txtDok.Text = Dok
         txtDatDok.Text = FormatDateTime(DatDok, DateFormat.ShortDate)
         txtSklad.Text = CStr(Sklad)
-        txtSkladNaziv.Text = CStr(classSklad.cacheSklad.Rows.Find(Sklad).Item("SKL_NAZIV"))
+        If SkladRow IsNot Nothing Then txtSkladNaziv.Text = CStr(SkladRow.Item("SKL_NAZIV"))
         If Not String.IsNullOrWhiteSpace(napomena) Then
             lblNapomena.Text = LR(290) & ": " & napomena
         End If
