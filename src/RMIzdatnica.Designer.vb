@@ -300,7 +300,7 @@ Partial Class RMIzdatnica
         'XrLabel4
         '
         Me.XrLabel4.Borders = DevExpress.XtraPrinting.BorderSide.None
-        Me.XrLabel4.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Faktura.PARTNER_SIFRA")})
+        Me.XrLabel4.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "IzdatnicaDT.PARTNER_SIFRA")})
         Me.XrLabel4.Font = New System.Drawing.Font("Tahoma", 6.0!)
         Me.XrLabel4.LocationFloat = New DevExpress.Utils.PointFloat(245.0!, 2.000015!)
         Me.XrLabel4.Name = "XrLabel4"
