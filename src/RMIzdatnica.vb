@@ -58,6 +58,7 @@ Public Class RMIzdatnica
                 dsX = ws.PrintZaostaci(gFirmaGUID, FazID_Fazovi, strSortID, strPoruka)
                 ' A non-empty strPoruka ends construction before any data or captions are set.
                 If strPoruka <> "" Then
+                    ws.Close()
                     GlobalServiceMessage("RMIzdatnica_Zaostaci", strPoruka)
                     Exit Sub
                 End If
@@ -70,9 +71,11 @@ Public Class RMIzdatnica
             ws.Close()
 
         Catch ex As System.Net.WebException
+            ws.Abort()
             GlobalWebServiceMessage()
             Exit Sub
         Catch exc As Exception
+            ws.Abort()
             GlobalServiceMessage("RMIzdatnica", exc.ToString)
             Exit Sub
         End Try
