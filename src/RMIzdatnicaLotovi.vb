@@ -34,6 +34,12 @@ Public Class RMIzdatnicaLotovi
         Catch ex As Exception
             GlobalServiceMessage("RMIzdatnicaLotovi", ex.ToString)
             Exit Sub
+        Finally
+            Try
+                ws6.Close()
+            Catch
+                ws6.Abort()
+            End Try
         End Try
 
         ' Clearing the designer tables keeps the added "IzdatnicaDT" from failing as a duplicate
