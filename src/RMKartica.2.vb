@@ -31,11 +31,15 @@ Partial Public Class RMKartica
             ' report keeps only its designer content and no movement data.
             If Not String.IsNullOrEmpty(sError) Then
                 WarningMessage(sError)
+                objCjenovnik.Dispose()
                 Exit Sub
             End If
 
         Catch ex As Exception
+            WS.Abort()
             GlobalServiceMessage("RMKartica", ex.ToString)
+            objCjenovnik.Dispose()
+            Exit Sub
         End Try
 
         ' Zeroing has to happen before the table is copied below, because the copy is what the
