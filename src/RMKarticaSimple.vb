@@ -29,6 +29,7 @@ Public Class RMKarticaSimple
             CR5.Close()
             If Not String.IsNullOrEmpty(sError) Then WarningMessage(sError) : Exit Sub
         Catch ex As Exception
+            CR5.Abort()
             GlobalServiceMessage("RMKartica", ex.ToString)
             Exit Sub
         End Try
