@@ -265,6 +265,7 @@ Public Class RMKarticaUpitnaForm
         ' Show the report's preview.
         Dim tool As PrintTool = New ReportPrintTool(report, False)
         tool.ShowRibbonPreview()
+        SetHourGlass(False)
 
     End Sub
 
