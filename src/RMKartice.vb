@@ -13,7 +13,9 @@ Partial Public Class RMKartice
         Dim messageStr = ""
         Try
             DS = bmx.Report_KarticeRM(gFirmaGUID, NizSifriPlu, NizSkladista, OdDat, DoDat, WithDnevna, gLanguage, messageStr)
+            bmx.Close()
         Catch ex As Exception
+            bmx.Abort()
             messageStr = ex.ToString
         End Try
 
