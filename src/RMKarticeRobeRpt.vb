@@ -35,6 +35,7 @@ Partial Public Class RMKarticeRobeRpt
                 xmlStream.Dispose()
             End If
         Catch ex As Exception
+            ws.Abort()
             errMsg = ex.ToString
         End Try
         ' Only exceptions reach this point, since a service error has already exited. The full
@@ -46,7 +47,7 @@ Partial Public Class RMKarticeRobeRpt
         ' Without profit rights, margin and cost values are zeroed in the fetched data before it
         ' is copied into the report. They never reach the bound table, so no hidden field can
         ' reveal them.
-        If GetUser.UserRights(gFirmaGUID).Profit = 0 Then
+        If GetUser.UserRights(gFirmaGUID).Profit = 0 AndAlso myDS.Tables.Count > 0 Then
             While brojac <= myDS.Tables(0).Rows.Count - 1
                 myDS.Tables(0).Rows(brojac)("RMS_ULAZMARZAV") = 0D
                 myDS.Tables(0).Rows(brojac)("RMS_IZLAZMARZAV") = 0D
@@ -58,8 +59,10 @@ Partial Public Class RMKarticeRobeRpt
 
         ' The table must be named "KarticeRobe". Copy gives a table that is independent of myDS,
         ' so disposing myDS next does not affect the report data.
-        RmIzvjestaji1.Tables.Clear()
-        RmIzvjestaji1.Tables.Add(myDS.Tables("KarticeRobe").Copy)
+        If myDS.Tables.Contains("KarticeRobe") Then
+            RmIzvjestaji1.Tables.Clear()
+            RmIzvjestaji1.Tables.Add(myDS.Tables("KarticeRobe").Copy)
+        End If
         myDS.Dispose()
 
         Call FixedResursi()
@@ -121,10 +124,10 @@ Partial Public Class RMKarticeRobeRpt
             End If
         End If
 
-        ' Each item's footer forces a new page, except the first one, so every item after the
-        ' first starts a fresh page. Without the option the footer is not printed at all.
+        ' Each item's footer forces a new page after it, except the last one, so every item after
+        ' the first starts a fresh page. Without the option the footer is not printed at all.
         If svakaPosebno Then
-            GFSifra.PageBreak = PageBreak.BeforeBandExceptFirstEntry
+            GFSifra.PageBreak = PageBreak.AfterBandExceptLastEntry
         Else
             Me.GFSifra.Visible = False
         End If
