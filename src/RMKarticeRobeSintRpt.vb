@@ -48,6 +48,7 @@ Partial Public Class RMKarticeRobeSintRpt
             End If
 
         Catch ex As Exception
+            oCloud.Abort()
             sError = ex.ToString
         End Try
 
@@ -56,7 +57,7 @@ Partial Public Class RMKarticeRobeSintRpt
         If sError <> "" Then Me.txtTitle.Text = sError : Exit Sub
 
         ' fake RP
-        If GetUser().UserRights(gFirmaGUID).Profit = 0 Then
+        If GetUser().UserRights(gFirmaGUID).Profit = 0 AndAlso ds.Tables.Count > 0 Then
             ' Margins are zeroed before the copy below, so users without profit rights never
             ' receive the real values in the bound table.
             For i As Integer = 0 To ds.Tables(0).Rows.Count - 1
@@ -65,10 +66,12 @@ Partial Public Class RMKarticeRobeSintRpt
             Next
         End If
 
-        Me.RmIzvjestaji1.Tables.Clear()
-        ' The table is copied because a DataTable can belong to only one DataSet, and the source
-        ' set is disposed right after.
-        Me.RmIzvjestaji1.Tables.Add(DirectCast(ds.Tables("KarticeRobe").Copy(), DataTable))
+        If ds.Tables.Count > 0 Then
+            Me.RmIzvjestaji1.Tables.Clear()
+            ' The table is copied because a DataTable can belong to only one DataSet, and the source
+            ' set is disposed right after.
+            Me.RmIzvjestaji1.Tables.Add(DirectCast(ds.Tables("KarticeRobe").Copy(), DataTable))
+        End If
         ds.Dispose()
 
         ' iNivo 0 shows only totals, 1 also shows group headers, and any other value shows group
