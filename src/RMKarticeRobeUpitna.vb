@@ -11,6 +11,7 @@ Public Class RMKarticeRobeUpitna
     ''' report.
     ''' </summary>
     Friend myVS As VrsteSkladista
+    Private pocetniVS As VrsteSkladista
     Private selektGrupa As GridCheckMarkSelection
     Private selektSklad As GridCheckMarkSelection
     Private isLoading As Boolean
@@ -26,6 +27,7 @@ Public Class RMKarticeRobeUpitna
         SetHourGlass(True)
         ' Suppresses the period, warehouse and level handlers while the controls are filled.
         isLoading = True
+        pocetniVS = myVS
         Resursi()
         PopulateGridova()
         PopulateCboPeriodi()
@@ -140,6 +142,7 @@ Public Class RMKarticeRobeUpitna
         ' Top row with an empty P_SIFRA; EditValue "" selects it by default.
         r("P_SIFRA") = ""
         r("P_NAZIV") = "<" & LR(253, -1) & ">"
+        r("PUNINAZIV") = "<" & LR(253, -1) & ">"
         dT.Rows.InsertAt(r, 0)
         ' Commits the inserted row so the table carries no pending Added row.
         dT.AcceptChanges()
@@ -311,10 +314,12 @@ Public Class RMKarticeRobeUpitna
     Private Sub chkSvaSkladista_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkSvaSkladista.CheckedChanged
         If isLoading Then Exit Sub
 
-        ' Sets myVS to 0 on either check state and never restores it, so the report and help then
-        ' use 0.
-        If myVS <> 0 Then
+        ' Sets myVS to 0 while checked and restores the type the form was opened with when
+        ' unchecked.
+        If chkSvaSkladista.Checked Then
             myVS = 0
+        Else
+            myVS = pocetniVS
         End If
 
         PopulateGridova(False)
