@@ -219,6 +219,7 @@ Public Class RMKarticeUpitnaForm
         Dim myReport As New RMKartice(myPosPlu, mySklID, deOdDatuma.EditValue, deDodatuma.EditValue, rgVrsta.SelectedIndex, ceDnevnaObrada.Checked, ceGrupaPoSkladistu.Checked)
         Dim pt As DevExpress.XtraReports.UI.ReportPrintTool = New DevExpress.XtraReports.UI.ReportPrintTool(myReport, False)
         pt.ShowRibbonPreview()
+        Call SetHourGlass(False)
     End Sub
 #End Region
 
