@@ -108,9 +108,15 @@ Public Class RMKatalogReport
 
                             With New classArtikalBarkodovi(DTLoc.Rows(ii)("SIFRA"))
 
-                                DTLoc.Rows(ii)("BARKOD") = .DajPrviBarKod_LINQ
+                                Try
 
-                                .Dispose()
+                                    DTLoc.Rows(ii)("BARKOD") = .DajPrviBarKod_LINQ
+
+                                Finally
+
+                                    .Dispose()
+
+                                End Try
 
                             End With
 
