@@ -25,6 +25,7 @@ Public Class RMKontrolaRobnoForm
             ds = MyServis.AL_Kontrola_Robno(gFirmaGUID, CDate(deDoDat.EditValue))
             MyServis.Close()
         Catch GenEx As Exception
+            MyServis.Abort()
             WarningMessage("LineWin ex: " & GenEx.ToString)
             SetHourGlass(False)
             Exit Sub
