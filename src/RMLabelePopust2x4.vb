@@ -81,11 +81,12 @@ Public Class RMLabelePopust2x4
             End If
 
         Catch ex As Exception
+            oCloudService.Abort()
             GlobalServiceMessage("RMLabelePopustReport", ex.Message)
             Exit Sub
         End Try
 
-        oIzvjestaji1.Dispose()
+        If oIzvjestaji1 IsNot Nothing Then oIzvjestaji1.Dispose()
     End Sub
 
 End Class
