@@ -63,11 +63,12 @@ Public Class RMLabelePopustReport
                 lblPeriod.Text = "od " & dtStart & " do " & dtEnd
             End If
         Catch ex As Exception
+            Client.Abort()
             GlobalServiceMessage("RMLabelePopustReport", ex.Message)
             Exit Sub
         End Try
 
-        ds.Dispose()
+        If ds IsNot Nothing Then ds.Dispose()
 
     End Sub
 
