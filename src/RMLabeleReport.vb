@@ -38,7 +38,9 @@ Public Class RMLabeleReport
 
                 If Not String.IsNullOrEmpty(strError) Then WarningMessage(strError) : Exit Sub
             Catch ex As Exception
+                cc.Abort()
                 GlobalServiceMessage("RMLabeleReport", ex.ToString)
+                Exit Sub
             End Try
         Else
             Try
@@ -54,7 +56,9 @@ Public Class RMLabeleReport
                 DS1.Dispose()
                 If Not String.IsNullOrEmpty(strError) Then WarningMessage(strError) : Exit Sub
             Catch ex As Exception
+                cc.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
         End If
 
