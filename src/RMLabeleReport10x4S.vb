@@ -37,7 +37,9 @@ Public Class RMLabeleReport10x4S
                     Exit Sub
                 End If
             Catch ex As Exception
+                serv.Abort()
                 GlobalServiceMessage("RMLabeleReport12x5", ex.ToString)
+                Exit Sub
             End Try
         Else
             Try
@@ -57,7 +59,9 @@ Public Class RMLabeleReport10x4S
                     Exit Sub
                 End If
             Catch ex As Exception
+                serv.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
 
         End If
@@ -81,6 +85,8 @@ Public Class RMLabeleReport10x4S
                 Try
                     DS.Tables(0).Rows(i).Item("RMS_UNESENIBARKOD") = tmpClass.DajPrviBarKod_LINQ
                 Catch ex As Exception
+                    tmpClass.Dispose()
+                    GlobalServiceMessage("RMLabeleReport10x4S", ex.ToString)
                     Exit Sub
                 End Try
 
