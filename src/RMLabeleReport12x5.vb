@@ -36,7 +36,9 @@ Public Class RMLabeleReport12x5
                     Exit Sub
                 End If
             Catch ex As Exception
+                RaCloud.Abort()
                 GlobalServiceMessage("RMLabeleReport12x5", ex.ToString)
+                Exit Sub
             End Try
         Else
             Try
@@ -53,7 +55,9 @@ Public Class RMLabeleReport12x5
                     Exit Sub
                 End If
             Catch ex As Exception
+                RaCloud.Abort()
                 GlobalServiceMessage("RMLabeleReport12x5", ex.ToString)
+                Exit Sub
             End Try
         End If
         '----------ZA SREDJIVANJE KOLICINA
@@ -79,6 +83,7 @@ Public Class RMLabeleReport12x5
                     ' The error text stays on the label because the constructor stops before the
                     ' currency text is set below.
                     lblKM.Text = ex.Message
+                    CL.Dispose()
                     Exit Sub
                 End Try
                 CL.Dispose()
