@@ -20,8 +20,9 @@ Public Class RMLabeleReport12x5BRB
         Dim S As New DataSet("Izvjestaji1")
         If DT Is Nothing Then
 
+            Dim ws As CloudRMServisi.CloudRMServisiClient = Nothing
             Try
-                Dim ws As New CloudRMServisi.CloudRMServisiClient
+                ws = New CloudRMServisi.CloudRMServisiClient
                 Dim strError As String = String.Empty
 
                 ws.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
@@ -46,7 +47,9 @@ Public Class RMLabeleReport12x5BRB
                 End If
 
             Catch ex As Exception
+                If ws IsNot Nothing Then ws.Abort()
                 GlobalServiceMessage("RMLabeleReport12x5BRB", ex.ToString)
+                Exit Sub
             End Try
         Else
 
@@ -74,7 +77,9 @@ Public Class RMLabeleReport12x5BRB
                     Exit Sub
                 End If
             Catch ex As Exception
+                ws.Abort()
                 GlobalServiceMessage("RMLabeleReport3x8DC", ex.ToString)
+                Exit Sub
             End Try
         End If
         Dim i, j As Integer
@@ -97,6 +102,7 @@ Public Class RMLabeleReport12x5BRB
                     ' The error text goes to lblKM, because the constructor stops here, before
                     ' lblKM is set at the end.
                     lblKM.Text = exc.Message
+                    AB.Dispose()
                     Exit Sub
                 End Try
                 AB.Dispose()
