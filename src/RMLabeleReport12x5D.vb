@@ -27,7 +27,9 @@ Public Class RMLabeleReport12x5D
                     Exit Sub
                 End If
             Catch ex As Exception
+                CloudRMServisiPrint.Abort()
                 GlobalServiceMessage("RMLabeleReport12x5", ex.ToString)
+                Exit Sub
             End Try
         Else
             Try
@@ -46,7 +48,9 @@ Public Class RMLabeleReport12x5D
                     Exit Sub
                 End If
             Catch ex As Exception
+                CloudRMServisiPrint.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
         End If
 
@@ -68,6 +72,8 @@ Public Class RMLabeleReport12x5D
                 Try
                     DS.Tables(0).Rows(i)("RMS_UNESENIBARKOD") = obj.DajPrviBarKod_LINQ
                 Catch ex As Exception
+                    obj.Dispose()
+                    GlobalServiceMessage("RMLabeleReport12x5", ex.ToString)
                     Exit Sub
                 End Try
                 obj.Dispose()
