@@ -63,7 +63,9 @@ Public Class RMLabeleReport12x5DM
                 Next
 
             Catch ex As Exception
+                cSQLServerSvc.Abort()
                 GlobalServiceMessage("RMLabeleReport12x5", ex.ToString)
+                Exit Sub
             End Try
 
         Else
@@ -102,7 +104,9 @@ Public Class RMLabeleReport12x5DM
                 Next
 
             Catch ex As Exception
+                cSQLServerSvc.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
 
         End If
@@ -128,6 +132,8 @@ Public Class RMLabeleReport12x5DM
                     mDataSet.Tables(0).Rows(nI)("RMS_UNESENIBARKOD") = ArtBar.DajPrviBarKod_LINQ
                 Catch ex As Exception
                     ' If this lookup fails, the constructor stops before RmIzvjestaji1 is filled.
+                    ArtBar.Dispose()
+                    GlobalServiceMessage("RMLabeleReport12x5", ex.ToString)
                     Exit Sub
                 End Try
                 ArtBar.Dispose()
