@@ -30,7 +30,9 @@ Public Class RMLabeleReport12x5PK
                     Return
                 End If
             Catch ex As Exception
+                CloudServis.Abort()
                 GlobalServiceMessage("RMLabeleReport12x5PK", ex.ToString)
+                Return
             End Try
         Else
 
@@ -48,7 +50,9 @@ Public Class RMLabeleReport12x5PK
                     Return
                 End If
             Catch ex As Exception
+                CloudServis.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Return
             End Try
         End If
 
@@ -71,6 +75,8 @@ Public Class RMLabeleReport12x5PK
                     IZVJESTAJI1.Tables(0).Rows(i).Item("RMS_UNESENIBARKOD") = classArtikalBarkodovi.DajPrviBarKod_LINQ
                 Catch ex As Exception
                     ' One failing article ends the whole constructor, so no rows reach the report.
+                    classArtikalBarkodovi.Dispose()
+                    GlobalServiceMessage("RMLabeleReport12x5PK", ex.ToString)
                     Return
                 End Try
                 classArtikalBarkodovi.Dispose()
@@ -132,6 +138,7 @@ Public Class RMLabeleReport12x5PK
             Next i
         End If
 
+        Dim BrojRedova As Integer = IZVJESTAJI1.Tables(0).Rows.Count
         If (isPaketi) Then
             For i = 0 To IZVJESTAJI1.Tables(0).Rows.Count - 1
                 If ((IZVJESTAJI1.Tables(0).Rows(i).Item("RMS_ULAZ") + IZVJESTAJI1.Tables(0).Rows(i).Item("RMS_IZLAZ")) <> 0D) Then
@@ -154,9 +161,9 @@ Public Class RMLabeleReport12x5PK
         If (isKolicinske) Then
             If (DT Is Nothing) Then 'Kolicina brojevi
 
-                ' Rows copied by the packaging pass are visited here too, so with both flags each
-                ' copy is multiplied again by its quantity.
-                For i = 0 To IZVJESTAJI1.Tables(0).Rows.Count - 1
+                ' Only rows present before the packaging pass are visited, so its copies are not
+                ' multiplied again by their quantity.
+                For i = 0 To BrojRedova - 1
                     If VD = 72 Then
                         If CInt(IZVJESTAJI1.Tables(0).Rows(i).Item("RMS_ZAVISNI_NIV")) > 0 Then
                             For j = 2 To IZVJESTAJI1.Tables(0).Rows(i).Item("RMS_ZAVISNI_NIV")
