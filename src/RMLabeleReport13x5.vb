@@ -36,7 +36,9 @@ Public Class RMLabeleReport13x5
 
 
             Catch ex As Exception
+                blFirma.Abort()
                 GlobalServiceMessage("RMLabeleReport12x5", ex.ToString)
+                Exit Sub
             End Try
         Else
             Try
@@ -59,7 +61,9 @@ Public Class RMLabeleReport13x5
 
 
             Catch ex As Exception
+                blFirma.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
 
         End If
@@ -85,6 +89,7 @@ Public Class RMLabeleReport13x5
 
                 Catch ex As Exception
                     lblKM.Text = ex.Message
+                    classArtikalBarkodovi.Dispose()
                     Exit Sub
                 End Try
 
