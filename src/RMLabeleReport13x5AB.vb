@@ -24,11 +24,13 @@ Public Class RMLabeleReport13x5AB
                     Exit Sub
                 End If
             Catch ex As Exception
+                cl.Abort()
                 GlobalServiceMessage("RMLabeleReport13x5AB", ex.ToString)
+                Exit Sub
             End Try
         Else
+            Dim dsIzvor As New DataSet("DS")
             Try
-                Dim dsIzvor As New DataSet("DS")
                 Dim dtIzvor As New DataTable
                 ' A copy is sent because a DataTable can belong to only one DataSet, and renaming
                 ' it would change the caller's table.
@@ -43,7 +45,10 @@ Public Class RMLabeleReport13x5AB
                     Exit Sub
                 End If
             Catch ex As Exception
+                cl.Abort()
+                dsIzvor.Dispose()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
         End If
 
