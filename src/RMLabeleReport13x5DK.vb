@@ -36,7 +36,9 @@ Public Class RMLabeleReport13x5DK
                     Exit Sub
                 End If
             Catch ex As Exception
+                WebServisConnection.Abort()
                 GlobalServiceMessage("RMLabeleReport12x5", ex.ToString)
+                Exit Sub
             End Try
         Else 'Lista artikala direktno - poziv sa Cjenovnika
             Try
@@ -56,7 +58,9 @@ Public Class RMLabeleReport13x5DK
                     Exit Sub
                 End If
             Catch ex As Exception
+                WebServisConnection.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
         End If
 
@@ -78,6 +82,8 @@ Public Class RMLabeleReport13x5DK
                 Try
                     ds.Tables(0).Rows(i)("RMS_UNESENIBARKOD") = CB.DajPrviBarKod_LINQ
                 Catch ex As Exception
+                    CB.Dispose()
+                    GlobalServiceMessage("RMLabeleReport12x5", ex.ToString)
                     Exit Sub
                 End Try
                 CB.Dispose()
@@ -140,7 +146,7 @@ Public Class RMLabeleReport13x5DK
                         RED("ART_PAKOVANJE") = 1
                         RED("ART_JM") = found("ART_JM")
                         RED("RMS_VPC") = found("SKC_CIJENABEZ")
-                        RED("RMS_MPC") = found("SKC_CIJENASA")
+                        RED("RMS_MPC") = If(CShort(VS) <> 2 AndAlso KaoMPC = False, found("SKC_CIJENABEZ"), found("SKC_CIJENASA"))
 
                         ds.Tables(0).Rows.Add(RED)
                     End If
