@@ -38,13 +38,15 @@ Public Class RMLabeleReport13x5EM
                     Exit Sub
                 End If
             Catch ex As Exception
+                CloudRmUsluga.Abort()
                 GlobalServiceMessage("RMLabeleReport13x5EM", ex.ToString)
+                Exit Sub
             End Try
         Else
+            Dim ImperativDS As New DataSet("DS")
             Try
 
 
-                Dim ImperativDS As New DataSet("DS")
                 Dim ImperativDT As New DataTable
 
                 ImperativDT = DT.Copy
@@ -62,7 +64,10 @@ Public Class RMLabeleReport13x5EM
                     Exit Sub
                 End If
             Catch ex As Exception
+                CloudRmUsluga.Abort()
+                ImperativDS.Dispose()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
         End If
 
@@ -88,6 +93,7 @@ Public Class RMLabeleReport13x5EM
                     ' The error text shows in the currency cell, because returning here skips the
                     ' later assignment.
                     lblKM.Text = ex.Message
+                    BCPrv.Dispose()
                     Exit Sub
                 End Try
                 BCPrv.Dispose()
@@ -164,7 +170,7 @@ Public Class RMLabeleReport13x5EM
                     ' The row itself is the first label, so copies start at 2. The quotient
                     ' becomes the Integer loop bound: 12 units in packs of 4 gives 3, which is two
                     ' copies plus the original.
-                    For j = 2 To CInt(ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ")) / ds.Tables(0).Rows(i)("ART_PAKOVANJE")
+                    For j = 2 To CInt(Math.Ceiling((ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ")) / ds.Tables(0).Rows(i)("ART_PAKOVANJE")))
                         ds.Tables(0).ImportRow(ds.Tables(0).Rows(i))
                     Next j
                 End If
