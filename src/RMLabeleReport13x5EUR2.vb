@@ -40,7 +40,9 @@ Public Class RMLabeleReport13x5EUR2
                     Exit Sub
                 End If
             Catch ex As Exception
+                cls.Abort()
                 GlobalServiceMessage("RMLabeleReport12x5", ex.ToString)
+                Exit Sub
             End Try
         Else
             Try
@@ -57,7 +59,9 @@ Public Class RMLabeleReport13x5EUR2
                     Exit Sub
                 End If
             Catch ex As Exception
+                cls.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
         End If
 
@@ -82,6 +86,7 @@ Public Class RMLabeleReport13x5EUR2
                     ' The first barcode lookup that fails stops the rest and shows its message in
                     ' lblKM.
                     lblKM.Text = ex.Message
+                    abk.Dispose()
                     Exit Sub
                 End Try
                 abk.Dispose()
