@@ -40,7 +40,9 @@ Public Class RMLabeleReport1x12
                     Exit Sub
                 End If
             Catch ex As Exception
+                blCloud.Abort()
                 GlobalServiceMessage("RMLabeleReport1x12", ex.ToString)
+                Exit Sub
             End Try
        
         Else
@@ -58,7 +60,9 @@ Public Class RMLabeleReport1x12
                     Exit Sub
                 End If
             Catch ex As Exception
+                blCloud.Abort()
                 GlobalServiceMessage("RMLabeleReport1x12", ex.ToString)
+                Exit Sub
             End Try
         End If
 
