@@ -26,7 +26,9 @@ Public Class RMLabeleReport2x2M
                 ' its designer dataset.
                 If Not String.IsNullOrEmpty(ErrStr) Then WarningMessage(ErrStr) : Exit Sub
             Catch ex As Exception
+                client.Abort()
                 GlobalServiceMessage("RMLabeleReport2x4", ex.ToString)
+                Exit Sub
             End Try
         Else
             Try
@@ -40,7 +42,9 @@ Public Class RMLabeleReport2x2M
                 DS1.Dispose()
                 If Not String.IsNullOrEmpty(ErrStr) Then WarningMessage(ErrStr) : Exit Sub
             Catch ex As Exception
+                client.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
 
         End If
@@ -63,7 +67,7 @@ Public Class RMLabeleReport2x2M
                     fldMPC.DataBindings(0).FormatString = "{0:n" & CStr(gZ) & "}"
                 End If
         End Select
-        ' Runs after the swap, so rows added here keep SKC_CIJENASA in RMS_MPC. A DT row is added
+        ' Runs after the swap, so rows added here get the same swap of prices. A DT row is added
         ' only when no returned row has the same PLU and the price cache holds the (Sklad,
         ' SKC_SIFRA) key.
         If DT IsNot Nothing Then
@@ -88,8 +92,13 @@ Public Class RMLabeleReport2x2M
                         row("ART_NAZIV") = NR("ART_NAZIV")
                         row("RMZ_TKM") = " "
                         row("ART_JM") = NR("ART_JM")
-                        row("RMS_VPC") = NR("SKC_CIJENABEZ")
-                        row("RMS_MPC") = NR("SKC_CIJENASA")
+                        If VS <> 2 AndAlso KaoMPC = False Then
+                            row("RMS_VPC") = NR("SKC_CIJENASA")
+                            row("RMS_MPC") = NR("SKC_CIJENABEZ")
+                        Else
+                            row("RMS_VPC") = NR("SKC_CIJENABEZ")
+                            row("RMS_MPC") = NR("SKC_CIJENASA")
+                        End If
                         row("ART_PAKOVANJE") = CJ.Pakovanje
                         row("RMS_UNESENIBARKOD") = ""
                         row("ART_NAZIV2") = CJ.Naziv2
