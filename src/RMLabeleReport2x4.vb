@@ -46,7 +46,9 @@ Public Class RMLabeleReport2x4
                     Exit Sub
                 End If
             Catch ex As Exception
+                objWS.Abort()
                 GlobalServiceMessage("RMLabeleReport2x4", ex.ToString)
+                Exit Sub
             End Try
         Else
             Try
@@ -68,7 +70,9 @@ Public Class RMLabeleReport2x4
                 End If
 
             Catch ex As Exception
+                objWS.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
         End If
 
