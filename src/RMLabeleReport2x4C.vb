@@ -34,7 +34,9 @@ Public Class RMLabeleReport2x4C
                 End If
 
             Catch ex As Exception
+                cli.Abort()
                 GlobalServiceMessage("RMLabeleReport2x4", ex.ToString)
+                Exit Sub
             End Try
         Else
             Try
@@ -53,7 +55,9 @@ Public Class RMLabeleReport2x4C
                     Exit Sub
                 End If
             Catch ex As Exception
+                cli.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
         End If
         ' Unless VS is 2 or KaoMPC is set, RMS_VPC and RMS_MPC are swapped, so fldMPC, which is
