@@ -30,7 +30,9 @@ Public Class RMLabeleReport2x4CP
                     Exit Sub
                 End If
             Catch ex1 As Exception
+                proxy.Abort()
                 GlobalServiceMessage("RMLabeleReport2x4", ex1.ToString)
+                Exit Sub
             End Try
         Else
             Try
@@ -54,7 +56,9 @@ Public Class RMLabeleReport2x4CP
                     Exit Sub
                 End If
             Catch ex2 As Exception
+                proxy.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex2.ToString)
+                Exit Sub
             End Try
 
         End If
@@ -77,7 +81,7 @@ Public Class RMLabeleReport2x4CP
                 End If
         End Select
 
-        ' Rows added here come after the swap above, so their prices are never swapped.
+        ' Rows added here come after the swap above, so their prices are placed already swapped.
         If DT IsNot Nothing Then
             Dim isArtikalThere As Boolean = False
             Dim ArrKeyValues(1) As Object
@@ -109,8 +113,8 @@ Public Class RMLabeleReport2x4CP
                         RowItems.Item("ART_NAZIV") = objArtCjenovnik.Item("ART_NAZIV")
                         RowItems.Item("RMZ_TKM") = " "
                         RowItems.Item("ART_JM") = objArtCjenovnik.Item("ART_JM")
-                        RowItems.Item("RMS_VPC") = objArtCjenovnik.Item("SKC_CIJENABEZ")
-                        RowItems.Item("RMS_MPC") = objArtCjenovnik.Item("SKC_CIJENASA")
+                        RowItems.Item("RMS_VPC") = If(VS <> 2 AndAlso Not KaoMPC, objArtCjenovnik.Item("SKC_CIJENASA"), objArtCjenovnik.Item("SKC_CIJENABEZ"))
+                        RowItems.Item("RMS_MPC") = If(VS <> 2 AndAlso Not KaoMPC, objArtCjenovnik.Item("SKC_CIJENABEZ"), objArtCjenovnik.Item("SKC_CIJENASA"))
                         RowItems.Item("ART_PAKOVANJE") = objArtikal.Pakovanje
                         RowItems.Item("RMS_UNESENIBARKOD") = ""
                         RowItems.Item("ART_NAZIV2") = objArtikal.Naziv2
@@ -126,7 +130,7 @@ Public Class RMLabeleReport2x4CP
         ' 12 / 4 adds two copies, giving three labels.
         If isPaketi Then
             For i As Int32 = 0 To ds.Tables(0).Rows.Count - 1
-                If ds.Tables(0).Rows(i).Item("RMS_ULAZ") + ds.Tables(0).Rows(i).Item("RMS_IZLAZ") <> 0D Then
+                If NullToNula(ds.Tables(0).Rows(i).Item("RMS_ULAZ")) + NullToNula(ds.Tables(0).Rows(i).Item("RMS_IZLAZ")) <> 0D Then
                     ' A package of 0 is treated as 1 so the division below cannot divide by zero.
                     If ds.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0D Then
                         ds.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
