@@ -35,14 +35,16 @@ Public Class RMLabeleReport2x4FA
                 End If
 
             Catch ex As Exception
+                PrintClient.Abort()
                 GlobalServiceMessage("RMLabeleReport2x4", ex.ToString)
+                Exit Sub
             End Try
 
         Else
 
+            Dim CjenovnikDt As New DataSet("DS")
             Try
 
-                Dim CjenovnikDt As New DataSet("DS")
                 Dim TempDT As New DataTable()
                 ' A DataTable can belong to only one DataSet, so a renamed copy is sent and the
                 ' caller's table keeps its name and owner.
@@ -61,7 +63,10 @@ Public Class RMLabeleReport2x4FA
                 End If
 
             Catch ex As Exception
+                PrintClient.Abort()
+                CjenovnikDt.Dispose()
                 modPomocneFunkcije.GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
 
         End If
