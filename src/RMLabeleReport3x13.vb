@@ -44,7 +44,9 @@ Public Class RMLabeleReport3x13
                 End If
 
             Catch ex As Exception
+                cloudServis.Abort()
                 GlobalServiceMessage("RMLabeleReport3x13", ex.ToString)
+                Exit Sub
             End Try
         Else
             Try
@@ -63,7 +65,9 @@ Public Class RMLabeleReport3x13
                     Exit Sub
                 End If
             Catch ex As Exception
+                cloudServis.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
         End If
 
@@ -89,6 +93,7 @@ Public Class RMLabeleReport3x13
                     ' Leaving here keeps this message, which the last line would otherwise replace
                     ' with the currency.
                     lblKM.Text = ex.Message
+                    Bk.Dispose()
                     Exit Sub
                 End Try
 
@@ -141,7 +146,7 @@ Public Class RMLabeleReport3x13
                         newDR("ART_PAKOVANJE") = 1
                         newDR("ART_JM") = DR("ART_JM")
                         newDR("RMS_VPC") = DR("SKC_CIJENABEZ")
-                        newDR("RMS_MPC") = DR("SKC_CIJENASA")
+                        newDR("RMS_MPC") = If(VS = 2 OrElse KaoMPC, DR("SKC_CIJENASA"), DR("SKC_CIJENABEZ"))
                         ReportData.Tables(0).Rows.Add(newDR)
                     End If
 
