@@ -14,9 +14,10 @@ Public Class RMLabeleReport3x4ED
         ' Add any initialization after the InitializeComponent() call.
         Dim DS As New DataSet("Izvjestaji1")
         If DT Is Nothing Then
+            Dim SC As CloudRMServisiClient = Nothing
             Try
                 'za sad bez cachinga, olaksava razvoj, ipak se koristi samo za preglede
-                Dim SC As New CloudRMServisiClient
+                SC = New CloudRMServisiClient
                 Dim PomError As String = String.Empty
                 SC.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
                 SC.ClientCredentials.UserName.Password = gAutoLoginPassword
@@ -35,6 +36,7 @@ Public Class RMLabeleReport3x4ED
                     Exit Sub
                 End If
             Catch ex As Exception
+                If SC IsNot Nothing Then SC.Abort()
                 GlobalServiceMessage("RMLabeleReport", ex.ToString)
                 Exit Sub
             End Try
@@ -120,6 +122,7 @@ Public Class RMLabeleReport3x4ED
                     DS.Tables(0).Rows(i)("RMS_SIFRA") = "Šifra:" & DS.Tables(0).Rows(i)("RMS_SIFRA")
                 Next
             Catch ex As Exception
+                SC.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
                 Exit Sub
             End Try
@@ -127,7 +130,7 @@ Public Class RMLabeleReport3x4ED
             If PozivIzPomDok Then
                 For i As Integer = 0 To DS.Tables(0).Rows.Count - 1
                     For j As Integer = 0 To DT.Rows.Count - 1
-                        If DS.Tables(0).Rows(i)("RMS_SIFRA") = NullToPrazno(DT.Rows(j)("SKC_SIFRA")) AndAlso NullToPrazno(DT.Rows(j)("UNESENIBARKOD")) <> "" Then
+                        If DS.Tables(0).Rows(i)("RMS_SIFRA") = "Šifra:" & NullToPrazno(DT.Rows(j)("SKC_SIFRA")) AndAlso NullToPrazno(DT.Rows(j)("UNESENIBARKOD")) <> "" Then
                             DS.Tables(0).Rows(i)("RMS_UNESENIBARKOD") = DT.Rows(j)("UNESENIBARKOD")
                         End If
                     Next
@@ -229,7 +232,7 @@ Public Class RMLabeleReport3x4ED
             Else
                 For i As Integer = 0 To DS.Tables(0).Rows.Count - 1
                     For k As Integer = 0 To DT.Rows.Count - 1
-                        If DS.Tables(0).Rows(i)("RMS_SIFRA") = DT.Rows(k)("SKC_SIFRA") Then
+                        If DS.Tables(0).Rows(i)("RMS_SIFRA") = DT.Rows(k)("SKC_SIFRA") OrElse DS.Tables(0).Rows(i)("RMS_SIFRA") = "Šifra:" & NullToPrazno(DT.Rows(k)("SKC_SIFRA")) Then
                             For j As Object = 2 To DT.Rows(k)("KOL")
                                 DS.Tables(0).ImportRow(DS.Tables(0).Rows(i))
                             Next
@@ -243,7 +246,9 @@ Public Class RMLabeleReport3x4ED
             Dim Bc As String = NullToPrazno(DS.Tables(0).Rows(i)("RMS_UNESENIBARKOD"))
             ' Only rows with no barcode are filled, using the item's first barcode.
             If Bc = "" Then
-                Dim bk As New classArtikalBarkodovi(DS.Tables(0).Rows(i)("RMS_SIFRA"))
+                Dim Sif As String = NullToPrazno(DS.Tables(0).Rows(i)("RMS_SIFRA"))
+                If Sif.StartsWith("Šifra:") Then Sif = Sif.Substring("Šifra:".Length)
+                Dim bk As New classArtikalBarkodovi(Sif)
                 DS.Tables(0).Rows(i)("RMS_UNESENIBARKOD") = bk.DajPrviBarKod_LINQ
                 bk.Dispose()
             End If
