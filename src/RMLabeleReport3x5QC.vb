@@ -29,7 +29,9 @@ Public Class RMLabeleReport3x5QC
             Exit Sub
           End If
         Catch ex As System.Exception
+          CRM.Abort()
           Call GlobalServiceMessage("RMLabeleReport3x8QC", ex.ToString)
+          Exit Sub
         End Try
       Else
         Try
@@ -48,7 +50,9 @@ Public Class RMLabeleReport3x5QC
             Exit Sub
           End If
         Catch ex As System.Exception
+          CRM.Abort()
           Call GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+          Exit Sub
         End Try
       End If
 
@@ -118,7 +122,7 @@ Public Class RMLabeleReport3x5QC
         ' ULAZ+IZLAZ 24 and ART_PAKOVANJE 6 give 4 labels, the original row plus 3 copies. CInt
         ' rounds half to even, so 10/4 gives 2 labels.
         For i = 0 To ds.Tables(0).Rows.Count - 1
-          If ds.Tables(0).Rows(i).Item("RMS_ULAZ") + ds.Tables(0).Rows(i).Item("RMS_IZLAZ") <> 0D Then
+          If NullToNula(ds.Tables(0).Rows(i).Item("RMS_ULAZ")) + NullToNula(ds.Tables(0).Rows(i).Item("RMS_IZLAZ")) <> 0D Then
             If ds.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0D Then
               ds.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
             End If
