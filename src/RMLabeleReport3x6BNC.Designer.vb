@@ -203,7 +203,7 @@ Partial Class RMLabeleReport3x6BNC
         Me.fldMPC.StylePriority.UseTextAlignment = False
         Me.fldMPC.Text = "fldMPC"
         Me.fldMPC.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        Me.fldMPC.TextFormatString = "{0:n2} KMMM"
+        Me.fldMPC.TextFormatString = "{0:n2} KM"
         '
         'XrLabel3
         '
