@@ -56,7 +56,9 @@ Public Class RMLabeleReport3x6BNC
                     Return
                 End If
             Catch ex As Exception
+                serviceReport.Abort()
                 modPomocneFunkcije.GlobalServiceMessage("RMLabeleReport3x6BNC", ex.ToString)
+                Return
             End Try
         Else
             Try
@@ -76,7 +78,9 @@ Public Class RMLabeleReport3x6BNC
                     Return
                 End If
             Catch ex As Exception
+                serviceReport.Abort()
                 modPomocneFunkcije.GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Return
             End Try
         End If
 
@@ -108,8 +112,9 @@ Public Class RMLabeleReport3x6BNC
                 For j = 0 To DS.Tables(0).Rows.Count - 1
                     ' An item the service did not return is rebuilt from the cached prices, keyed
                     ' by (Sklad, SKC_SIFRA). Rows added here come after the swap above, so their
-                    ' prices are never swapped. An item missing from the cache gets no label.
-                    If DT.Rows(i)("PLU") = NullToNula(DS.Tables(0).Rows(j)("ART_POS_PLUKASE")) Then
+                    ' prices are entered already swapped the same way. An item missing from the
+                    ' cache gets no label.
+                    If DT.Rows(i)("SKC_SIFRA") = DS.Tables(0).Rows(j)("RMS_SIFRA") Then
                         imade = True
                         Exit For
                     End If
@@ -129,8 +134,8 @@ Public Class RMLabeleReport3x6BNC
                         novired("ART_NAZIV") = sqlDR("ART_NAZIV")
                         novired("RMZ_TKM") = " "
                         novired("ART_JM") = sqlDR("ART_JM")
-                        novired("RMS_VPC") = sqlDR("SKC_CIJENABEZ")
-                        novired("RMS_MPC") = sqlDR("SKC_CIJENASA")
+                        novired("RMS_VPC") = If(VS <> 2 AndAlso Not KaoMPC, sqlDR("SKC_CIJENASA"), sqlDR("SKC_CIJENABEZ"))
+                        novired("RMS_MPC") = If(VS <> 2 AndAlso Not KaoMPC, sqlDR("SKC_CIJENABEZ"), sqlDR("SKC_CIJENASA"))
                         novired("ART_PAKOVANJE") = temp_art.Pakovanje
                         novired("RMS_UNESENIBARKOD") = ""
                         novired("ART_NAZIV2") = temp_art.Naziv2
@@ -147,7 +152,7 @@ Public Class RMLabeleReport3x6BNC
                 ' The label count is quantity divided by package size, rounded by CInt. For
                 ' example, 24 pieces in packages of 6 give 4 labels: the original row plus 3
                 ' copies. A size of 0 is treated as 1.
-                If DS.Tables(0).Rows(i)("RMS_ULAZ") + DS.Tables(0).Rows(i)("RMS_IZLAZ") <> 0 Then
+                If NullToNula(DS.Tables(0).Rows(i)("RMS_ULAZ")) + NullToNula(DS.Tables(0).Rows(i)("RMS_IZLAZ")) <> 0 Then
                     If DS.Tables(0).Rows(i)("ART_PAKOVANJE") = 0 Then
                         DS.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
                     End If
@@ -228,7 +233,7 @@ Public Class RMLabeleReport3x6BNC
             End If
         Next
         For i = 0 To DS.Tables(0).Rows.Count - 1
-            If NullToPrazno(DS.Tables(0).Rows(i)("RMZ_TKM")) <> "" Then
+            If NullToPrazno(DS.Tables(0).Rows(i)("RMZ_TKM")).Trim <> "" Then
                 ' The year of RMZ_DATDOK is appended, as in "TKM / 2024" form.
                 DS.Tables(0).Rows(i)("RMZ_TKM") = DS.Tables(0).Rows(i)("RMZ_TKM") + " / " + Year(NullToDatumPrazan(DS.Tables(0).Rows(i)("RMZ_DATDOK"))).ToString
             End If
