@@ -35,7 +35,9 @@ Public Class RMLabeleReport3x7
                     WarningMessage(GreskaString) : Exit Sub
                 End If
             Catch ex As Exception
+                ws.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
 
 
@@ -55,7 +57,9 @@ Public Class RMLabeleReport3x7
                     WarningMessage(GreskaString) : Exit Sub
                 End If
             Catch ex As Exception
+                ws.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
 
 
