@@ -52,7 +52,9 @@ Public Class RMLabeleReport3x8A
                     Exit Sub
                 End If
             Catch ex As Exception
+                CL1.Abort()
                 GlobalServiceMessage("RMLabeleReport", ex.ToString)
+                Exit Sub
             End Try
         Else
             Try
@@ -71,7 +73,9 @@ Public Class RMLabeleReport3x8A
                     Exit Sub
                 End If
             Catch ex As Exception
+                CL1.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
 
             ' A non-empty barcode entered in the caller's table replaces the returned one. If a
@@ -136,10 +140,15 @@ Public Class RMLabeleReport3x8A
                         RED("ART_PAKOVANJE") = 1
                         RED("ART_JM") = RED_CJ("ART_JM")
 
-                        ' These rows are added after the swap, so their prices stay in the columns
-                        ' named by the cache.
-                        RED("RMS_VPC") = RED_CJ("SKC_CIJENABEZ")
-                        RED("RMS_MPC") = RED_CJ("SKC_CIJENASA")
+                        ' These rows are added after the swap, so their prices are placed the
+                        ' same way the swap places them.
+                        If VS <> 2 AndAlso KaoMPC = False Then
+                            RED("RMS_VPC") = RED_CJ("SKC_CIJENASA")
+                            RED("RMS_MPC") = RED_CJ("SKC_CIJENABEZ")
+                        Else
+                            RED("RMS_VPC") = RED_CJ("SKC_CIJENABEZ")
+                            RED("RMS_MPC") = RED_CJ("SKC_CIJENASA")
+                        End If
                         DS1.Tables(0).Rows.Add(RED)
                     End If
                 End If
