@@ -37,7 +37,9 @@ Public Class RMLabeleReport3x8AT
           Exit Sub
         End If
       Catch ex As Exception
+        CloudRM.Abort()
         GlobalServiceMessage("RMLabeleReport", ex.ToString)
+        Exit Sub
       End Try
     Else
       Try
@@ -54,7 +56,9 @@ Public Class RMLabeleReport3x8AT
           Exit Sub
         End If
       Catch ex As Exception
+        CloudRM.Abort()
         GlobalServiceMessage("RMLabeleReport3x8AT", ex.ToString)
+        Exit Sub
       End Try
     End If
 
@@ -127,8 +131,13 @@ Public Class RMLabeleReport3x8AT
             dr("RMS_UNESENIBARKOD") = " "
             dr("ART_PAKOVANJE") = 1
             dr("ART_JM") = r1("ART_JM")
-            dr("RMS_VPC") = r1("SKC_CIJENABEZ")
-            dr("RMS_MPC") = r1("SKC_CIJENASA")
+            If VS <> 2 AndAlso KaoMPC = False Then
+              dr("RMS_VPC") = r1("SKC_CIJENASA")
+              dr("RMS_MPC") = r1("SKC_CIJENABEZ")
+            Else
+              dr("RMS_VPC") = r1("SKC_CIJENABEZ")
+              dr("RMS_MPC") = r1("SKC_CIJENASA")
+            End If
             ds.Tables(0).Rows.Add(dr)
           End If
 
