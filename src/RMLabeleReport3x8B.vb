@@ -39,7 +39,9 @@ Public Class RMLabeleReport3x8B
 					Exit Sub
 				End If
 			Catch ex As Exception
+				oCloud.Abort()
 				GlobalServiceMessage("RMLabeleReport", ex.ToString)
+				Exit Sub
 			End Try
 
 		Else
@@ -59,7 +61,9 @@ Public Class RMLabeleReport3x8B
 					Exit Sub
 				End If
 			Catch ex As Exception
+				oCloud.Abort()
 				GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+				Exit Sub
 			End Try
 		End If
 
