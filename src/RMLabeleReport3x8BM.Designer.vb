@@ -38,7 +38,7 @@ Partial Class RMLabeleReport3x8BM
         'Detail
         '
         Me.Detail.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrLabel1, Me.XrLabel2, Me.fldNaziv, Me.lblTKM, Me.fldBarCode, Me.fldPakovanje, Me.XrLabel6, Me.lblKM, Me.fldMPC})
-        Me.Detail.HeightF = 142.0!
+        Me.Detail.HeightF = 141.0!
         Me.Detail.KeepTogether = True
         Me.Detail.MultiColumn.ColumnSpacing = 8.0!
         Me.Detail.MultiColumn.ColumnWidth = 256.0!
