@@ -34,7 +34,9 @@ Public Class RMLabeleReport3x8BM
                     Exit Sub
                 End If
             Catch ex As Exception
+                CRM.Abort()
                 GlobalServiceMessage("RMLabeleReport3x9", ex.ToString)
+                Exit Sub
             End Try
         Else
             Try
@@ -53,7 +55,9 @@ Public Class RMLabeleReport3x8BM
                     Exit Sub
                 End If
             Catch ex As Exception
+                CRM.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
         End If
         ' This branch reads DT.Rows, so it needs DT to be passed. The first DT row with a matching
@@ -76,6 +80,7 @@ Public Class RMLabeleReport3x8BM
                     ' If a barcode lookup fails, the error text goes into lblKM and the report
                     ' data is never filled.
                     lblKM.Text = ex.Message
+                    ArtBark.Dispose()
                     Exit Sub
                 End Try
                 ArtBark.Dispose()
