@@ -330,7 +330,9 @@ Public Class RMLabeleReport3x8Bar
                 End If
 
             Catch ex As Exception
+                CRM.Abort()
                 GlobalServiceMessage("RMLabeleReport", ex.ToString)
+                Exit Sub
             End Try
         Else
             Try
@@ -350,7 +352,9 @@ Public Class RMLabeleReport3x8Bar
                 End If
 
             Catch ex As Exception
+                CRM.Abort()
                 GlobalServiceMessage("RMLabeleReport3x8Bar", ex.ToString)
+                Exit Sub
             End Try
         End If
 
