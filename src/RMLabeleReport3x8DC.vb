@@ -10,8 +10,9 @@ Public Class RMLabeleReport3x8DC
         Dim ds As New DataSet("Izvjestaji1")
 
         If DT Is Nothing Then
+            Dim RMSQL As CloudRMServisi.CloudRMServisiClient = Nothing
             Try
-                Dim RMSQL As New CloudRMServisi.CloudRMServisiClient
+                RMSQL = New CloudRMServisi.CloudRMServisiClient
                 Dim msgErr As String = String.Empty
                 RMSQL.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
                 RMSQL.ClientCredentials.UserName.Password = gAutoLoginPassword
@@ -31,7 +32,9 @@ Public Class RMLabeleReport3x8DC
                     Exit Sub
                 End If
             Catch ex As Exception
+                If RMSQL IsNot Nothing Then RMSQL.Abort()
                 GlobalServiceMessage("RMLabeleReport", ex.ToString)
+                Exit Sub
             End Try
         Else
             Dim RMSQL As New CloudRM.CloudRMClient
@@ -59,7 +62,9 @@ Public Class RMLabeleReport3x8DC
                     Exit Sub
                 End If
             Catch ex As Exception
+                RMSQL.Abort()
                 GlobalServiceMessage("RMLabeleReport3x8DC", ex.ToString)
+                Exit Sub
             End Try
         End If
 
@@ -113,7 +118,7 @@ Public Class RMLabeleReport3x8DC
                         dr("RMZ_DOK") = " "
                         dr("ART_NAZIV") = drSKC("ART_NAZIV")
                         dr("RMZ_TKM") = " "
-                        dr("RMS_UNESENIBARKOD") = " "
+                        dr("RMS_UNESENIBARKOD") = ""
                         dr("ART_PAKOVANJE") = 1
                         dr("ART_JM") = drSKC("ART_JM")
                         dr("RMS_VPC") = drSKC("SKC_CIJENABEZ")
