@@ -45,7 +45,9 @@ Public Class RMLabeleReport3x8DC2
                 End If
 
             Catch ex As Exception
+                bl.Abort()
                 GlobalServiceMessage("RMLabeleReport", ex.ToString)
+                Exit Sub
             End Try
 
         Else
@@ -69,7 +71,9 @@ Public Class RMLabeleReport3x8DC2
                 End If
 
             Catch ex As Exception
+                bl.Abort()
                 GlobalServiceMessage("RMLabeleReport3x8Code", ex.ToString)
+                Exit Sub
             End Try
         End If
 
@@ -273,6 +277,8 @@ Public Class RMLabeleReport3x8DC2
                 Else
                     nule = nule.PadLeft(gZ, CType("0", Char))
                 End If
+            Else
+                nule = fd.ToString.Substring(1)
             End If
             ds.Tables(0).Rows(i).Item("RMZ_RF") = nule
         Next
