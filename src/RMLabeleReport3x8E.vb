@@ -22,8 +22,9 @@ Public Class RMLabeleReport3x8E
         Dim pm As classArtikalBarkodovi
         If DT Is Nothing Then
 
+            Dim dx As CloudRMServisi.CloudRMServisiClient = Nothing
             Try
-                Dim dx As New CloudRMServisi.CloudRMServisiClient
+                dx = New CloudRMServisi.CloudRMServisiClient
                 Dim err_msg As String = String.Empty
                 dx.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
                 dx.ClientCredentials.UserName.Password = gAutoLoginPassword
@@ -41,7 +42,9 @@ Public Class RMLabeleReport3x8E
                     Exit Sub
                 End If
             Catch ex As Exception
+                If dx IsNot Nothing Then dx.Abort()
                 GlobalServiceMessage("RMLabeleReport", ex.ToString)
+                Exit Sub
             End Try
 
         Else
@@ -66,7 +69,9 @@ Public Class RMLabeleReport3x8E
                     Exit Sub
                 End If
             Catch ex As Exception
+                dx.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
 
             If PozivIzPomDok Then
@@ -129,7 +134,7 @@ Public Class RMLabeleReport3x8E
                         aRow("RMZ_DOK") = " "
                         aRow("ART_NAZIV") = aRow1("ART_NAZIV")
                         aRow("RMZ_TKM") = " "
-                        aRow("RMS_UNESENIBARKOD") = " "
+                        aRow("RMS_UNESENIBARKOD") = ""
                         aRow("ART_PAKOVANJE") = 1
                         aRow("ART_JM") = aRow1("ART_JM")
                         aRow("RMS_VPC") = aRow1("SKC_CIJENABEZ")
