@@ -11,8 +11,9 @@ Public Class RMLabeleReport3x8EA
         InitializeComponent()
         Dim Ds1 As New DataSet("Izvjestaji1")
         If IsNothing(DT) Then
+            Dim client As CloudRMServisiClient = Nothing
             Try
-                Dim client As CloudRMServisiClient = New CloudRMServisiClient()
+                client = New CloudRMServisiClient()
                 Dim Greske As String = String.Empty
                 client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
                 client.ClientCredentials.UserName.Password = gAutoLoginPassword
@@ -36,7 +37,9 @@ Public Class RMLabeleReport3x8EA
                     Exit Sub
                 End If
             Catch ex As Exception
+                If client IsNot Nothing Then client.Abort()
                 GlobalServiceMessage("RMLabeleReport", ex.ToString)
+                Exit Sub
             End Try
         Else
             Dim client As New CloudRM.CloudRMClient()
@@ -62,7 +65,9 @@ Public Class RMLabeleReport3x8EA
                     Exit Sub
                 End If
             Catch ex As Exception
+                client.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
 
             ' A barcode the user typed in DT replaces the returned one for the same code. Empty
@@ -117,7 +122,7 @@ Public Class RMLabeleReport3x8EA
                         Prvi.Item("RMZ_DOK") = " "
                         Prvi.Item("ART_NAZIV") = rwCjenovnik.Item("ART_NAZIV")
                         Prvi.Item("RMZ_TKM") = " "
-                        Prvi.Item("RMS_UNESENIBARKOD") = " "
+                        Prvi.Item("RMS_UNESENIBARKOD") = ""
                         Prvi.Item("ART_PAKOVANJE") = 1
                         Prvi.Item("ART_JM") = rwCjenovnik.Item("ART_JM")
                         Prvi.Item("RMS_VPC") = rwCjenovnik.Item("SKC_CIJENABEZ")
