@@ -40,7 +40,9 @@ Public Class RMLabeleReport3x8EUR2
                     Exit Sub
                 End If
             Catch ex As Exception
+                service.Abort()
                 GlobalServiceMessage("RMLabeleReport", ex.ToString)
+                Exit Sub
             End Try
         Else
             Try
@@ -60,7 +62,9 @@ Public Class RMLabeleReport3x8EUR2
                     Exit Sub
                 End If
             Catch ex As Exception
+                service.Abort()
                 GlobalServiceMessage("RMLabeleReport3x8Bar", ex.ToString)
+                Exit Sub
             End Try
         End If
 
@@ -106,8 +110,8 @@ Public Class RMLabeleReport3x8EUR2
             For idx = 0 To DT.Rows.Count - 1
                 Nasao = False
                 For idx2 = 0 To dsIzvjestaji.Tables(0).Rows.Count - 1
-                    ' NullToNula makes a missing PLU on a returned row compare as zero.
-                    If DT.Rows(idx).Item("PLU") = NullToNula(dsIzvjestaji.Tables(0).Rows(idx2).Item("ART_POS_PLUKASE")) Then
+                    ' Items are matched on their code, as in the price cache and the copying below.
+                    If DT.Rows(idx).Item("SKC_SIFRA") = dsIzvjestaji.Tables(0).Rows(idx2).Item("RMS_SIFRA") Then
                         Nasao = True
                         Exit For
                     End If
@@ -144,7 +148,7 @@ Public Class RMLabeleReport3x8EUR2
             ' VB reads the For limit once, so rows appended by ImportRow are not copied again in
             ' the same pass.
             For idx = 0 To dsIzvjestaji.Tables(0).Rows.Count - 1
-                If dsIzvjestaji.Tables(0).Rows(idx).Item("RMS_ULAZ") + dsIzvjestaji.Tables(0).Rows(idx).Item("RMS_IZLAZ") <> 0D Then
+                If NullToNula(dsIzvjestaji.Tables(0).Rows(idx).Item("RMS_ULAZ")) + NullToNula(dsIzvjestaji.Tables(0).Rows(idx).Item("RMS_IZLAZ")) <> 0D Then
                     ' A package size of zero is treated as 1 so the division below cannot fail.
                     If dsIzvjestaji.Tables(0).Rows(idx).Item("ART_PAKOVANJE") = 0D Then dsIzvjestaji.Tables(0).Rows(idx).Item("ART_PAKOVANJE") = 1
                     ' The original row is the first label; quantity 12 in packages of 4 gives 12 /
