@@ -32,7 +32,9 @@ Public Class RMLabeleReport3x8F
                     Exit Sub
                 End If
             Catch ex As Exception
+                client.Abort()
                 GlobalServiceMessage("RMLabeleReport", ex.ToString())
+                Exit Sub
             End Try
         Else
             Try
@@ -53,7 +55,9 @@ Public Class RMLabeleReport3x8F
                     Exit Sub
                 End If
             Catch ex As Exception
+                client.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString())
+                Exit Sub
             End Try
         End If
 
