@@ -42,7 +42,9 @@ Public Class RMLabeleReport3x8K
                     Return
                 End If
             Catch ex As Exception
+                CRM.Abort()
                 GlobalServiceMessage("RMLabeleReport", ex.ToString)
+                Return
             End Try
         Else
             Try
@@ -61,7 +63,9 @@ Public Class RMLabeleReport3x8K
                     Return
                 End If
             Catch ex As Exception
+                CRM.Abort()
                 GlobalServiceMessage("RMLabeleReport3x8K", ex.ToString)
+                Return
             End Try
         End If
         'Ako forma nije vec postavila, a razlika je, onda
@@ -226,7 +230,7 @@ Public Class RMLabeleReport3x8K
                 If VS = 2 Then
                     RF1 = RF1.PadLeft(2, "0"c)
                 Else
-                    RF1 = RF1.PadLeft(gZ, "0"c)
+                    RF1 = RF1.PadLeft(maxVRIJ.ToString.Length - 1, "0"c)
                 End If
             End If
             ds1.Tables(0).Rows(i)("RMZ_RF") = RF1
