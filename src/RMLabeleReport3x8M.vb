@@ -37,7 +37,9 @@ Public Class RMLabeleReport3x8M
                     Exit Sub
                 End If
             Catch ex As Exception
+                cloudSrv.Abort()
                 GlobalServiceMessage("RMLabeleReport", ex.ToString)
+                Exit Sub
             End Try
         Else
             Try
@@ -55,7 +57,9 @@ Public Class RMLabeleReport3x8M
                     Exit Sub
                 End If
             Catch ex As Exception
+                cloudSrv.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
 
             ' A barcode typed into DT replaces the returned one for the same code; if several DT
@@ -115,7 +119,7 @@ Public Class RMLabeleReport3x8M
                         raus.Item("RMZ_DOK") = " "
                         raus.Item("ART_NAZIV") = Skc_cije.Item("ART_NAZIV")
                         raus.Item("RMZ_TKM") = " "
-                        raus.Item("RMS_UNESENIBARKOD") = " "
+                        raus.Item("RMS_UNESENIBARKOD") = ""
                         raus.Item("ART_PAKOVANJE") = 1
                         raus.Item("ART_JM") = Skc_cije.Item("ART_JM")
                         raus.Item("RMS_VPC") = Skc_cije.Item("SKC_CIJENABEZ")
