@@ -17,8 +17,9 @@ Public Class RMLabeleReport3x8MX
     Dim x As Integer
 
     If (DT Is Nothing) Then
+      Dim da As CloudRMServisi.CloudRMServisiClient = Nothing
       Try
-        Dim da As New CloudRMServisi.CloudRMServisiClient
+        da = New CloudRMServisi.CloudRMServisiClient
         Dim err As String = String.Empty
         da.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
         da.ClientCredentials.UserName.Password = gAutoLoginPassword
@@ -35,7 +36,9 @@ Public Class RMLabeleReport3x8MX
           Return
         End If
       Catch ex As Exception
+        If da IsNot Nothing Then da.Abort()
         GlobalServiceMessage("RMLabeleReport", ex.ToString)
+        Return
       End Try
     Else
       Dim da As New CloudRM.CloudRMClient
@@ -58,7 +61,9 @@ Public Class RMLabeleReport3x8MX
           Return
         End If
       Catch ex As Exception
+        da.Abort()
         GlobalServiceMessage("RMLabeleReport3x8DC", ex.ToString)
+        Return
       End Try
     End If
     If PozivIzPomDok Then
@@ -117,8 +122,8 @@ Public Class RMLabeleReport3x8MX
             newRow("RMS_UNESENIBARKOD") = " "
             newRow("ART_PAKOVANJE") = 1
             newRow("ART_JM") = foundRow("ART_JM")
-            newRow("RMS_VPC") = foundRow("SKC_CIJENABEZ")
-            newRow("RMS_MPC") = foundRow("SKC_CIJENASA")
+            newRow("RMS_VPC") = If(VS <> 2 AndAlso KaoMPC = False, foundRow("SKC_CIJENASA"), foundRow("SKC_CIJENABEZ"))
+            newRow("RMS_MPC") = If(VS <> 2 AndAlso KaoMPC = False, foundRow("SKC_CIJENABEZ"), foundRow("SKC_CIJENASA"))
             d.Tables(0).Rows.Add(newRow)
           End If
         End If
