@@ -41,7 +41,9 @@ Public Class RMLabeleReport3x8MXCode
                 End If
 
             Catch ex As Exception
+                wcfCloudRM.Abort()
                 GlobalServiceMessage("RMLabeleReport", ex.ToString)
+                Exit Sub
             End Try
         Else
 
@@ -61,7 +63,9 @@ Public Class RMLabeleReport3x8MXCode
                 End If
 
             Catch ex As Exception
+                wcfCloudRM.Abort()
                 GlobalServiceMessage("RMLabeleReport3x8MXCode", ex.ToString)
+                Exit Sub
             End Try
         End If
 
