@@ -48,7 +48,7 @@ Partial Class RMLabeleReport3x8P2
         'Detail
         '
         Me.Detail.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrBarCode1, Me.XrLabel18, Me.XrLabel17, Me.XrLabel15, Me.XrLabel13, Me.XrLabel12, Me.XrLabel11, Me.XrLabel10, Me.XrLabel8, Me.XrLabel9, Me.XrLabel7, Me.XrLabel5, Me.XrLabel2, Me.XrLabel3, Me.XrLabel4, Me.XrLabel1})
-        Me.Detail.HeightF = 142.0!
+        Me.Detail.HeightF = 141.0!
         Me.Detail.KeepTogether = True
         Me.Detail.MultiColumn.ColumnSpacing = 8.0!
         Me.Detail.MultiColumn.ColumnWidth = 256.0!
