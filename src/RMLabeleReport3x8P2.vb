@@ -40,7 +40,9 @@ Public Class RMLabeleReport3x8P2
                 End If
 
             Catch ex As Exception
+                wsIzvj.Abort()
                 GlobalServiceMessage("RMLabeleReport3x8P2", ex.ToString)
+                Exit Sub
             End Try
         Else
 
@@ -67,7 +69,9 @@ Public Class RMLabeleReport3x8P2
                 End If
 
             Catch ex As Exception
+                wsIzvj.Abort()
                 GlobalServiceMessage("RMLabeleReport3x8P2", ex.ToString)
+                Exit Sub
             End Try
 
         End If
@@ -100,6 +104,8 @@ Public Class RMLabeleReport3x8P2
 
                     ' If the barcode lookup fails, the constructor ends and the report stays bound
                     ' to its empty designer dataset.
+                    bark.Dispose()
+                    GlobalServiceMessage("RMLabeleReport3x8P2", ex.ToString)
                     Exit Sub
                 End Try
                 bark.Dispose()
@@ -161,7 +167,7 @@ Public Class RMLabeleReport3x8P2
                         drNew("ART_PAKOVANJE") = 1
                         drNew("ART_JM") = drFound("ART_JM")
                         drNew("RMS_VPC") = drFound("SKC_CIJENABEZ")
-                        drNew("RMS_MPC") = drFound("SKC_CIJENASA")
+                        drNew("RMS_MPC") = If(VS <> 2 AndAlso KaoMPC = False, drFound("SKC_CIJENABEZ"), drFound("SKC_CIJENASA"))
 
                         DSIzvj.Tables(0).Rows.Add(drNew)
 
