@@ -36,7 +36,9 @@ Public Class RMLabeleReport3x8S
                     Exit Sub
                 End If
             Catch ex As Exception
+                ws.Abort()
                 GlobalServiceMessage("RMLabeleReport", ex.ToString)
+                Exit Sub
             End Try
         Else
             Try
@@ -56,7 +58,9 @@ Public Class RMLabeleReport3x8S
                     Exit Sub
                 End If
             Catch ex As Exception
+                ws.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
         End If
 
@@ -107,8 +111,13 @@ Public Class RMLabeleReport3x8S
                         rNV.Item("RMS_UNESENIBARKOD") = " "
                         rNV.Item("ART_PAKOVANJE") = 1
                         rNV.Item("ART_JM") = rSK.Item("ART_JM")
-                        rNV.Item("RMS_VPC") = rSK.Item("SKC_CIJENABEZ")
-                        rNV.Item("RMS_MPC") = rSK.Item("SKC_CIJENASA")
+                        If VS <> 2 And KaoMPC = False Then
+                            rNV.Item("RMS_VPC") = rSK.Item("SKC_CIJENASA")
+                            rNV.Item("RMS_MPC") = rSK.Item("SKC_CIJENABEZ")
+                        Else
+                            rNV.Item("RMS_VPC") = rSK.Item("SKC_CIJENABEZ")
+                            rNV.Item("RMS_MPC") = rSK.Item("SKC_CIJENASA")
+                        End If
                         ds1.Tables(0).Rows.Add(rNV)
 
                     End If
@@ -129,9 +138,9 @@ Public Class RMLabeleReport3x8S
                 If ds1.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0 Then
                     ds1.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
                 End If
-                ' The quotient is converted to Integer when assigned. For example, 25 in packs of
+                ' The quotient is truncated to Integer. For example, 25 in packs of
                 ' 10 gives 2.5, which becomes 2.
-                iZaIspis = CInt(ds1.Tables(0).Rows(i).Item("RMS_ULAZ") + ds1.Tables(0).Rows(i).Item("RMS_IZLAZ")) / (ds1.Tables(0).Rows(i).Item("ART_PAKOVANJE"))
+                iZaIspis = CInt(Fix(CInt(ds1.Tables(0).Rows(i).Item("RMS_ULAZ") + ds1.Tables(0).Rows(i).Item("RMS_IZLAZ")) / (ds1.Tables(0).Rows(i).Item("ART_PAKOVANJE"))))
                 For ii As Integer = 2 To iZaIspis
                     ds1.Tables(0).ImportRow(ds1.Tables(0).Rows(i))
                 Next
