@@ -21,8 +21,9 @@ Public Class RMLabeleReport3x8TEIK
         Dim oArtikalBarCode As classArtikalBarkodovi
 
         If DT Is Nothing Then
+            Dim sc As CloudRMServisi.CloudRMServisiClient = Nothing
             Try
-                Dim sc As New CloudRMServisi.CloudRMServisiClient()
+                sc = New CloudRMServisi.CloudRMServisiClient()
                 Dim strError As String = String.Empty
 
                 sc.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
@@ -44,7 +45,9 @@ Public Class RMLabeleReport3x8TEIK
                     Exit Sub
                 End If
             Catch ex As Exception
+                If sc IsNot Nothing Then sc.Abort()
                 GlobalServiceMessage("RMLabeleReport", ex.ToString)
+                Exit Sub
             End Try
         Else
 
@@ -54,8 +57,8 @@ Public Class RMLabeleReport3x8TEIK
             scRM.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
             scRM.ClientCredentials.UserName.Password = gAutoLoginPassword
             scRM.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRM"))
+            Dim dsTmp As New DataSet("DS")
             Try
-                Dim dsTmp As New DataSet("DS")
                 Dim dtTmp As New DataTable
                 ' A DataTable can belong to only one DataSet, so a copy is renamed and sent,
                 ' leaving the caller's DT untouched.
@@ -72,7 +75,10 @@ Public Class RMLabeleReport3x8TEIK
                     Exit Sub
                 End If
             Catch ex As Exception
+                scRM.Abort()
+                dsTmp.Dispose()
                 GlobalServiceMessage("RMLabeleReport3x8DC", ex.ToString)
+                Exit Sub
             End Try
         End If
         ' This needs DT. The first row with a matching code supplies the entered barcode.
