@@ -38,13 +38,15 @@ Public Class RMLabeleReport4x10MX
                     Exit Sub
                 End If
             Catch ex As Exception
+                mServis.Abort()
                 GlobalServiceMessage("RMLabeleReport4x10MX", ex.ToString)
+                Exit Sub
             End Try
 
         Else
+            Dim DSpom As New DataSet("DS")
             Try
 
-                Dim DSpom As New DataSet("DS")
                 Dim DTpom As New DataTable
                 ' Works on a copy so renaming the table to DT leaves the caller's table unchanged.
                 DTpom = DT.Copy()
@@ -62,7 +64,10 @@ Public Class RMLabeleReport4x10MX
                     Exit Sub
                 End If
             Catch ex As Exception
+                mServis.Abort()
+                DSpom.Dispose()
                 GlobalServiceMessage("RMLabeleReport4x9Tools", ex.ToString)
+                Exit Sub
             End Try
         End If
 
