@@ -43,7 +43,7 @@ Partial Class RMLabeleReport4x10U
         'Detail
         '
         Me.Detail.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrLabel4, Me.XrBarCode1, Me.XrLabel1, Me.XrLabel3, Me.XrLabel10, Me.XrLabel11, Me.XrLabel2, Me.XrLabel12, Me.XrLabel18, Me.XrLabel19, Me.XrLabel17, Me.XrLabel20, Me.lblGodProizv})
-        Me.Detail.HeightF = 114.0!
+        Me.Detail.HeightF = 112.8!
         Me.Detail.KeepTogether = True
         Me.Detail.MultiColumn.ColumnSpacing = 6.0!
         Me.Detail.MultiColumn.ColumnWidth = 192.0!
