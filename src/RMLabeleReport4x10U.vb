@@ -41,7 +41,9 @@ Public Class RMLabeleReport4x10U
                 End If
 
             Catch ex As Exception
+                wsCloudRMServisi.Abort()
                 GlobalServiceMessage("RMLabeleReport2x6", ex.ToString)
+                Exit Sub
             End Try
         Else
 
@@ -61,7 +63,9 @@ Public Class RMLabeleReport4x10U
                 End If
 
             Catch ex As Exception
+                wsCloudRMServisi.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
         End If
 
@@ -109,8 +113,13 @@ Public Class RMLabeleReport4x10U
                         ' these rows.
                         nr.Item("ART_PAKOVANJE") = 1
                         nr.Item("ART_JM") = DR_Cijena.Item("ART_JM")
-                        nr.Item("RMS_VPC") = DR_Cijena.Item("SKC_CIJENABEZ")
-                        nr.Item("RMS_MPC") = DR_Cijena.Item("SKC_CIJENASA")
+                        If VS <> 2 AndAlso Not KaoMPC Then
+                            nr.Item("RMS_VPC") = DR_Cijena.Item("SKC_CIJENASA")
+                            nr.Item("RMS_MPC") = DR_Cijena.Item("SKC_CIJENABEZ")
+                        Else
+                            nr.Item("RMS_VPC") = DR_Cijena.Item("SKC_CIJENABEZ")
+                            nr.Item("RMS_MPC") = DR_Cijena.Item("SKC_CIJENASA")
+                        End If
                         DS.Tables(0).Rows.Add(nr)
                     End If
                 End If
