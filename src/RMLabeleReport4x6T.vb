@@ -43,7 +43,9 @@ Public Class RMLabeleReport4x6T
                 End If
 
             Catch ex As Exception
+                Client.Abort()
                 GlobalServiceMessage("RMLabeleReport2x6", ex.ToString)
+                Return
             End Try
         Else
             Try
@@ -68,7 +70,9 @@ Public Class RMLabeleReport4x6T
 
             Catch ex As Exception
 
+                Client.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Return
 
             End Try
         End If
@@ -127,8 +131,13 @@ Public Class RMLabeleReport4x6T
                         NDr("RMS_UNESENIBARKOD") = " "
                         NDr("ART_PAKOVANJE") = 1
                         NDr("ART_JM") = DR("ART_JM")
-                        NDr("RMS_VPC") = DR("SKC_CIJENABEZ")
-                        NDr("RMS_MPC") = DR("SKC_CIJENASA")
+                        If VS <> 2 AndAlso KaoMPC = False Then
+                            NDr("RMS_VPC") = DR("SKC_CIJENASA")
+                            NDr("RMS_MPC") = DR("SKC_CIJENABEZ")
+                        Else
+                            NDr("RMS_VPC") = DR("SKC_CIJENABEZ")
+                            NDr("RMS_MPC") = DR("SKC_CIJENASA")
+                        End If
 
                         DS.Tables(0).Rows.Add(NDr)
 
