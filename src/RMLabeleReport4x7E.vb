@@ -40,7 +40,9 @@ Public Class RMLabeleReport4x7E
                     Exit Sub
                 End If
             Catch ex As Exception
+                CloudRM.Abort()
                 GlobalServiceMessage("RMLabeleReport2x6", ex.ToString)
+                Exit Sub
             End Try
         Else
             Try
@@ -62,7 +64,9 @@ Public Class RMLabeleReport4x7E
                     Exit Sub
                 End If
             Catch ex As Exception
+                CloudRM.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
         End If
 
@@ -125,8 +129,13 @@ Public Class RMLabeleReport4x7E
                         DR("RMS_UNESENIBARKOD") = " "
                         DR("ART_PAKOVANJE") = 1
                         DR("ART_JM") = SkC("ART_JM")
-                        DR("RMS_VPC") = SkC("SKC_CIJENABEZ")
-                        DR("RMS_MPC") = SkC("SKC_CIJENASA")
+                        If VS <> 2 AndAlso Not KaoMPC Then 'VPC
+                            DR("RMS_VPC") = SkC("SKC_CIJENASA")
+                            DR("RMS_MPC") = SkC("SKC_CIJENABEZ")
+                        Else
+                            DR("RMS_VPC") = SkC("SKC_CIJENABEZ")
+                            DR("RMS_MPC") = SkC("SKC_CIJENASA")
+                        End If
 
                         DS_Local.Tables(0).Rows.Add(DR)
                     End If
