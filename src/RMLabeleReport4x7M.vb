@@ -23,7 +23,9 @@ Public Class RMLabeleReport4x7M
                 cloud.Close()
                 If Not String.IsNullOrEmpty(ErrorMSG) Then WarningMessage(ErrorMSG) : Exit Sub
             Catch ex As Exception
+                cloud.Abort()
                 GlobalServiceMessage("RMLabeleReport4x7M", ex.ToString)
+                Exit Sub
             End Try
         Else
             Try
@@ -37,7 +39,9 @@ Public Class RMLabeleReport4x7M
                 d.Dispose()
                 If Not String.IsNullOrEmpty(ErrorMSG) Then WarningMessage(ErrorMSG) : Exit Sub
             Catch ex As Exception
+                cloud.Abort()
                 GlobalServiceMessage("RMLabeleReport4x7M", ex.ToString)
+                Exit Sub
             End Try
         End If
         lblKM.Text = "MP Cijena (" & GetFirma().DomVal & ")"
