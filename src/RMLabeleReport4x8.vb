@@ -23,7 +23,9 @@ Public Class RMLabeleReport4x8
                 ' borders are applied.
                 If Not String.IsNullOrEmpty(strError) Then WarningMessage(strError) : Exit Sub
             Catch ex As Exception
+                oCloudRM.Abort()
                 GlobalServiceMessage("RMLabeleReport2x6", ex.ToString)
+                Exit Sub
             End Try
         Else
             Try
@@ -37,7 +39,9 @@ Public Class RMLabeleReport4x8
                 oCloudRM.Close() : _tmpDS.Dispose()
                 If Not String.IsNullOrEmpty(strError) Then WarningMessage(strError) : Exit Sub
             Catch ex As Exception
+                oCloudRM.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
         End If
 
@@ -82,8 +86,8 @@ Public Class RMLabeleReport4x8
                     key(0) = Sklad : key(1) = DT.Rows(i)("SKC_SIFRA")
                     cache_skc = classCjenovnik.cacheSkladCijene.Rows.Find(key)
                     If Not cache_skc Is Nothing Then
-                        ' These rows are added after the price swap, so their prices are not
-                        ' exchanged.
+                        ' These rows are added after the price swap, so their prices are placed
+                        ' in the same swapped order here.
                         row = Izvjestaj1.Tables(0).NewRow
                         row("RMS_SIFRA") = cache_skc("SKC_SIFRA")
                         row("RMZ_DOK") = " "
@@ -94,8 +98,8 @@ Public Class RMLabeleReport4x8
                         ' rows.
                         row("ART_PAKOVANJE") = 1
                         row("ART_JM") = cache_skc("ART_JM")
-                        row("RMS_VPC") = cache_skc("SKC_CIJENABEZ")
-                        row("RMS_MPC") = cache_skc("SKC_CIJENASA")
+                        row("RMS_VPC") = If(VS <> 2 AndAlso Not KaoMPC, cache_skc("SKC_CIJENASA"), cache_skc("SKC_CIJENABEZ"))
+                        row("RMS_MPC") = If(VS <> 2 AndAlso Not KaoMPC, cache_skc("SKC_CIJENABEZ"), cache_skc("SKC_CIJENASA"))
                         Izvjestaj1.Tables(0).Rows.Add(row)
                     End If
                 End If
