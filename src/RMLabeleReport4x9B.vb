@@ -141,7 +141,7 @@ Public Class RMLabeleReport4x9B
             Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
         Me.fldProizv.CanGrow = False
         Me.fldProizv.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "RobnoTablica.PR_NAZIV")})
-        Me.fldProizv.Font = New System.Drawing.Font("Tahoma", 72.0!)
+        Me.fldProizv.Font = New System.Drawing.Font("Tahoma", 7.0!)
         Me.fldProizv.LocationFloat = New DevExpress.Utils.PointFloat(21.19791!, 87.99999!)
         Me.fldProizv.Name = "fldProizv"
         Me.fldProizv.Padding = New DevExpress.XtraPrinting.PaddingInfo(1, 2, 0, 0, 100.0!)
@@ -356,7 +356,9 @@ Public Class RMLabeleReport4x9B
                     Return
                 End If
             Catch ex As Exception
+                client.Abort()
                 modPomocneFunkcije.GlobalServiceMessage("RMLabeleReport2x6", ex.ToString)
+                Return
             End Try
         Else
             Try
@@ -375,7 +377,9 @@ Public Class RMLabeleReport4x9B
                     Return
                 End If
             Catch ex As Exception
+                client.Abort()
                 modPomocneFunkcije.GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Return
             End Try
         End If
 
@@ -406,7 +410,7 @@ Public Class RMLabeleReport4x9B
 
         ' Items in the chosen list that the service did not return are matched by PLU, with a null
         ' PLU counted as zero. They are added from the price cache. Items missing from the cache
-        ' get no label. These rows come after the swap, so RMS_VPC keeps SKC_CIJENABEZ.
+        ' get no label. These rows come after the swap, so their prices are swapped the same way here.
         If DT IsNot Nothing Then
             Dim nadjen As Boolean = False
             Dim drNovi, drCijena As DataRow
@@ -435,8 +439,13 @@ Public Class RMLabeleReport4x9B
                         drNovi("RMS_UNESENIBARKOD") = " "
                         drNovi("ART_PAKOVANJE") = 1
                         drNovi("ART_JM") = drCijena("ART_JM")
-                        drNovi("RMS_VPC") = drCijena("SKC_CIJENABEZ")
-                        drNovi("RMS_MPC") = drCijena("SKC_CIJENASA")
+                        If VS <> 2 AndAlso Not KaoMPC Then
+                            drNovi("RMS_VPC") = drCijena("SKC_CIJENASA")
+                            drNovi("RMS_MPC") = drCijena("SKC_CIJENABEZ")
+                        Else
+                            drNovi("RMS_VPC") = drCijena("SKC_CIJENABEZ")
+                            drNovi("RMS_MPC") = drCijena("SKC_CIJENASA")
+                        End If
                         ds.Tables(0).Rows.Add(drNovi)
                     End If
                 End If
