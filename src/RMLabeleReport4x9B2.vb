@@ -41,7 +41,9 @@ Public Class RMLabeleReport4x9B2
                     Exit Sub
                 End If
             Catch ex As Exception
+                RMSrv.Abort()
                 GlobalServiceMessage("RMLabeleReport2x6", ex.ToString)
+                Exit Sub
             End Try
         Else
             Try
@@ -62,7 +64,9 @@ Public Class RMLabeleReport4x9B2
                     Exit Sub
                 End If
             Catch ex As Exception
+                RMSrv.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
         End If
 
@@ -118,8 +122,13 @@ Public Class RMLabeleReport4x9B2
                         red("RMS_UNESENIBARKOD") = " "
                         red("ART_PAKOVANJE") = 1
                         red("ART_JM") = red1("ART_JM")
-                        red("RMS_VPC") = red1("SKC_CIJENABEZ")
-                        red("RMS_MPC") = red1("SKC_CIJENASA")
+                        If VS <> 2 AndAlso Not KaoMPC Then
+                            red("RMS_VPC") = red1("SKC_CIJENASA")
+                            red("RMS_MPC") = red1("SKC_CIJENABEZ")
+                        Else
+                            red("RMS_VPC") = red1("SKC_CIJENABEZ")
+                            red("RMS_MPC") = red1("SKC_CIJENASA")
+                        End If
 
                         Izvjestaji.Tables(0).Rows.Add(red)
                     End If
