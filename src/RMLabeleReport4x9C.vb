@@ -28,7 +28,9 @@ Public Class RMLabeleReport4x9C
                     Exit Sub
                 End If
             Catch ex As Exception
+                cl.Abort()
                 GlobalServiceMessage("RMLabeleReport2x6", ex.ToString)
+                Exit Sub
             End Try
         Else
             Try
@@ -47,7 +49,9 @@ Public Class RMLabeleReport4x9C
                     Exit Sub
                 End If
             Catch ex As Exception
+                cl.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
         End If
 
