@@ -42,7 +42,9 @@ Public Class RMLabeleReport4x9E
                 End If
 
             Catch ex As Exception
+                service.Abort()
                 GlobalServiceMessage("RMLabeleReport2x6", ex.ToString)
+                Exit Sub
             End Try
         Else
             Try
@@ -70,7 +72,9 @@ Public Class RMLabeleReport4x9E
                 End If
 
             Catch ex As Exception
+                service.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
 
         End If
@@ -139,8 +143,8 @@ Public Class RMLabeleReport4x9E
                         DR_Nova!RMS_UNESENIBARKOD = " "
                         DR_Nova!ART_PAKOVANJE = 1
                         DR_Nova!ART_JM = DR_Postojeca!ART_JM
-                        DR_Nova!RMS_VPC = DR_Postojeca!SKC_CIJENABEZ
-                        DR_Nova!RMS_MPC = DR_Postojeca!SKC_CIJENASA
+                        DR_Nova!RMS_VPC = If(VS <> 2 AndAlso Not KaoMPC, DR_Postojeca!SKC_CIJENASA, DR_Postojeca!SKC_CIJENABEZ)
+                        DR_Nova!RMS_MPC = If(VS <> 2 AndAlso Not KaoMPC, DR_Postojeca!SKC_CIJENABEZ, DR_Postojeca!SKC_CIJENASA)
                         ds.Tables(0).Rows.Add(DR_Nova)
                     End If
                 End If
