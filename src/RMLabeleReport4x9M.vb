@@ -39,7 +39,9 @@ Public Class RMLabeleReport4x9M
                     Exit Sub
                 End If
             Catch ex As Exception
+                CRM.Abort()
                 GlobalServiceMessage("RMLabeleReport2x6", ex.ToString)
+                Exit Sub
             End Try
         Else
             Try
@@ -59,7 +61,9 @@ Public Class RMLabeleReport4x9M
                     Exit Sub
                 End If
             Catch ex As Exception
+                CRM.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
 
         End If
