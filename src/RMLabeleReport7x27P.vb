@@ -40,7 +40,9 @@ Public Class RMLabeleReport7x27P
                     Exit Sub
                 End If
             Catch ex As Exception
+                RemoteDBQuery.Abort()
                 GlobalServiceMessage("RMLabeleReport12x5", ex.ToString)
+                Exit Sub
             End Try
         Else
             Try
@@ -60,7 +62,9 @@ Public Class RMLabeleReport7x27P
                     Exit Sub
                 End If
             Catch ex As Exception
+                RemoteDBQuery.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
         End If
 
@@ -83,6 +87,7 @@ Public Class RMLabeleReport7x27P
                 Catch ex As Exception
                     ' On failure the constructor returns before any data is bound, so the report
                     ' keeps its design-time dataset.
+                    cArtikalBarkodovi.Dispose()
                     Exit Sub
                 End Try
                 cArtikalBarkodovi.Dispose()
