@@ -64,11 +64,12 @@ Public Class RMLabeleReportA4HTML
         If PrikaziEAN13 = False Then Me.fldEAN13.Visible = False
         If PrikaziCode128 = False Then Me.fldCode128.Visible = False
 
-        ' Without the EAN13, the text starts at the top and takes both barcode heights, for
-        ' example 358 + 46 + 46 = 450.
+        ' Without the EAN13, the text starts at the top and takes the EAN13 height, plus the
+        ' Code128 height when that is hidden too, for example 358 + 46 + 46 = 450.
         If PrikaziEAN13 = False Then
             Me.fldHTMLText.LocationF = New Drawing.Point(0, 0)
-            Me.fldHTMLText.HeightF = Me.fldHTMLText.HeightF + Me.fldEAN13.HeightF + Me.fldCode128.HeightF
+            Me.fldHTMLText.HeightF = Me.fldHTMLText.HeightF + Me.fldEAN13.HeightF
+            If PrikaziCode128 = False Then Me.fldHTMLText.HeightF = Me.fldHTMLText.HeightF + Me.fldCode128.HeightF
         End If
 
         ' The setting is "x,y,width,height" in tenths of a millimetre. A short or non-numeric
@@ -123,7 +124,9 @@ Public Class RMLabeleReportA4HTML
                     Exit Sub
                 End If
             Catch ex As Exception
+                srv.Abort()
                 GlobalServiceMessage(cFunctionName, ex.ToString)
+                Exit Sub
             End Try
         Else
             Try
@@ -161,7 +164,9 @@ Public Class RMLabeleReportA4HTML
                     End If
                 End If
             Catch ex As Exception
+                srv.Abort()
                 GlobalServiceMessage("RMLabeleReportA4HTML", ex.ToString)
+                Exit Sub
             End Try
 
         End If
@@ -184,6 +189,7 @@ Public Class RMLabeleReportA4HTML
                     ' data.
                     ds.Tables(0).Rows(_i)("RMS_UNESENIBARKOD") = _artikalBarkodovi.DajPrviBarKod_LINQ
                 Catch ex As Exception
+                    _artikalBarkodovi.Dispose()
                     Exit Sub
                 End Try
                 _artikalBarkodovi.Dispose()
