@@ -49,9 +49,9 @@ Public Class RMLabeleReportZebra1
         ' tenths of a millimetre.
         fldEAN13.SizeF = New SizeF(ZebraWidth - ZebraMarginLeft - ZebraMarginRight, fldEAN13.SizeF.Height)
         fldCode128.SizeF = New SizeF(ZebraWidth - ZebraMarginLeft - ZebraMarginRight, fldCode128.SizeF.Height)
-        ' The text fills what is left of the page. With the defaults, 450 - 0 - 0 - 48 - 48.2448 =
-        ' 353.76 tenths of a millimetre.
-        fldHTMLText.SizeF = New SizeF(ZebraWidth - ZebraMarginLeft - ZebraMarginRight, ZebraHeight - ZebraMarginTop - ZebraMarginBottom - EAN13Visina - fldCode128.SizeF.Height)
+        ' The text fills what is left of the page. With the defaults, 450 - 0 - 0 - 48.2448 - 48.2448 =
+        ' 353.51 tenths of a millimetre.
+        fldHTMLText.SizeF = New SizeF(ZebraWidth - ZebraMarginLeft - ZebraMarginRight, ZebraHeight - ZebraMarginTop - ZebraMarginBottom - fldEAN13.SizeF.Height - fldCode128.SizeF.Height)
         fldCode128.LocationF = New PointF(0, fldEAN13.SizeF.Height + fldHTMLText.SizeF.Height)
 
         If PrikaziEAN13 = False Then
@@ -122,6 +122,7 @@ Public Class RMLabeleReportZebra1
                     Exit Sub
                 End If
             Catch ex As Exception
+                cloudRM_WCF.Abort()
                 GlobalServiceMessage("RMLabeleReport12x5", ex.ToString())
                 Exit Sub
             End Try
@@ -146,6 +147,7 @@ Public Class RMLabeleReportZebra1
 
 
             Catch ex As Exception
+                cloudRM_WCF.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString())
                 Exit Sub
             End Try
@@ -166,12 +168,14 @@ Public Class RMLabeleReportZebra1
             Next
         Else
             For i = 0 To DS.Tables(0).Rows.Count - 1
-                ' If reading any barcode fails, construction ends here with no message and the
+                ' If reading any barcode fails, a message is shown, construction ends here and the
                 ' report's data is not replaced.
                 Dim clsBark As New classArtikalBarkodovi(DS.Tables(0).Rows(i).Item("RMS_SIFRA"))
                 Try
                     DS.Tables(0).Rows(i).Item("RMS_UNESENIBARKOD") = clsBark.DajPrviBarKod_LINQ()
                 Catch ex As Exception
+                    clsBark.Dispose()
+                    WarningMessage(ex.Message)
                     Exit Sub
 
                 End Try
@@ -265,9 +269,8 @@ Public Class RMLabeleReportZebra1
             Next
         End If
 
-        ' Runs after the package pass, so when both flags are set the package copies are expanded
-        ' again and the counts multiply.
-        If isKolicinske Then
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For i = 0 To DS.Tables(0).Rows.Count - 1
                     ' For VD 72 the number of labels comes from RMS_ZAVISNI_NIV instead of the
@@ -403,8 +406,7 @@ Public Class RMLabeleReportZebra1
             End If
             RabatoProcent1 = FMDec(RabatoProcent1, 2)
             RSTR = RSTR.Replace("[POPUST_POS]", FormatNumber(RabatoProcent1, 2))
-            ' If Sklad is set but the item is not in the cache, the [LOKACIJA] tag stays in the
-            ' text unchanged.
+            ' If Sklad is set but the item is not in the cache, the [LOKACIJA] tag is removed.
             If Sklad > 0 Then
                 Dim Key(1) As Object
                 Key(0) = Sklad
@@ -412,6 +414,8 @@ Public Class RMLabeleReportZebra1
                 Dim cr As DataRow = classCjenovnik.cacheSkladCijene.Rows.Find(Key)
                 If cr IsNot Nothing Then
                     RSTR = RSTR.Replace("[LOKACIJA]", NullToPrazno(cr.Item("SKC_OPIS")))
+                Else
+                    RSTR = RSTR.Replace("[LOKACIJA]", "")
                 End If
             Else
                 RSTR = RSTR.Replace("[LOKACIJA]", "")
@@ -422,7 +426,7 @@ Public Class RMLabeleReportZebra1
             Rek &= RSTR
             Rek &= "</font>"
 
-            fldHTMLText.Font = New Font(fldHTMLText.Font, ZebraFontSize)
+            fldHTMLText.Font = New Font(fldHTMLText.Font.Name, CSng(ZebraFontSize), fldHTMLText.Font.Style, fldHTMLText.Font.Unit)
 
 
             r1 = DT1.NewRow
