@@ -173,7 +173,9 @@ Partial Public Class RMLabeleUpitnaForm
                     Return
                 End If
             Catch ex As Exception
+                _Servis.Abort()
                 Call GlobalServiceMessage("RMLabeleReport12x5", ex.ToString)
+                Return
             End Try
         Else
             Try
@@ -195,7 +197,9 @@ Partial Public Class RMLabeleUpitnaForm
                     Return
                 End If
             Catch ex As Exception
+                _Servis.Abort()
                 Call GlobalServiceMessage("ZebraZPL", ex.ToString)
+                Return
             End Try
         End If
 
@@ -222,6 +226,8 @@ Partial Public Class RMLabeleUpitnaForm
                     ' shown.
                     DS.Tables(0).Rows(n).Item("RMS_UNESENIBARKOD") = cb.DajPrviBarKod_LINQ
                 Catch ex As Exception
+                    cb.Dispose()
+                    Call GlobalServiceMessage("ZebraZPL", ex.ToString)
                     Exit Sub
                 End Try
                 cb.Dispose()
@@ -404,7 +410,7 @@ Partial Public Class RMLabeleUpitnaForm
             a = a.Replace("[VPC]", FormatNumber(DS.Tables(0).Rows(n).Item("RMS_VPC"), gZ))
             a = a.Replace("[MPC]", FormatNumber(DS.Tables(0).Rows(n).Item("RMS_MPC"), 2))
             a = a.Replace("[BARKOD]", DS.Tables(0).Rows(n).Item("RMS_UNESENIBARKOD"))
-            a = a.Replace("[KATBR]", DS.Tables(0).Rows(n).Item("ART_KATBR"))
+            a = a.Replace("[KATBR]", NullToPrazno(DS.Tables(0).Rows(n).Item("ART_KATBR")))
             a = a.Replace("[TK]", DS.Tables(0).Rows(n).Item("RMZ_TKM"))
             ' Every label shows the firm's domestic currency.
             a = a.Replace("[VAL]", GetFirma.DomVal)
