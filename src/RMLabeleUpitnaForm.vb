@@ -59,15 +59,14 @@ Partial Public Class RMLabeleUpitnaForm
         If FirmaSettings.Contains(FirmaSettingsEnum.LabeleUpitnaTipProizvoda.ToString) = True Then
             txtTipProizvoda.Text = NullToPrazno(FirmaSettings(FirmaSettingsEnum.LabeleUpitnaTipProizvoda.ToString).Value1)
         End If
-        If FirmaSettings.Contains(FirmaSettingsEnum.LabeleUpitnaTipLabele.ToString) = True Then
+        If isDirektFakture = False AndAlso FirmaSettings.Contains(FirmaSettingsEnum.LabeleUpitnaTipLabele.ToString) = True Then
 
             Try
                 ' Convert.ToInt16 throws on a non-numeric or out-of-range value, for example
                 ' "40000". The catch then keeps whatever selection the radio group already had.
                 Dim ivalue As Int16 = Convert.ToInt16(NullToNula(FirmaSettings.Item(FirmaSettingsEnum.LabeleUpitnaTipLabele.ToString).Value1))
-                ' A saved label type replaces the index 6 chosen above for isDirektFakture. The
-                ' forced selection survives only when no LabeleUpitnaTipLabele setting exists or
-                ' its value fails to convert.
+                ' A saved label type is not applied for isDirektFakture, so the index 6 chosen
+                ' above stays for direct sale labels.
                 rgLabele.EditValue = ivalue
 
             Catch ex As Exception
@@ -299,6 +298,7 @@ Partial Public Class RMLabeleUpitnaForm
         ' This writes the same setting that SnimiIzmjene writes when it is called with 0.
         SnimiPromjeneFirmaSettings(0, FirmaSettingsEnum.LabeleUpitnaTipProizvoda.ToString)
         '-labele
+        If isDirektFakture = False Then
         If FirmaSettings.Contains(FirmaSettingsEnum.LabeleUpitnaTipLabele.ToString) = True Then
             ' The selected value is stored as text. Load converts it back with Convert.ToInt16, so
             ' it has to stay a whole number.
@@ -312,6 +312,7 @@ Partial Public Class RMLabeleUpitnaForm
             FirmaSettings.Add(aclass, FirmaSettingsEnum.LabeleUpitnaTipLabele.ToString)
         End If
         SnimiPromjeneFirmaSettings(0, FirmaSettingsEnum.LabeleUpitnaTipLabele.ToString)
+        End If
 
 
     End Sub
