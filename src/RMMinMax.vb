@@ -26,14 +26,19 @@ Public Class RMMinMax
             ' are set.
             If Not String.IsNullOrEmpty(cSgn) Then
                 WarningMessage(cSgn)
+                Sif.Dispose()
                 Exit Sub
             End If
         Catch ex As Exception
             GlobalServiceMessage("RMMinMaxReport", ex.ToString)
+            ws.Abort()
         End Try
         ' Reached even after an exception: cDs is then still the empty set created above, so the
         ' missing table ends construction with no rows loaded.
-        If cDs Is Nothing OrElse cDs.Tables("RobnoTablica") Is Nothing Then Exit Sub
+        If cDs Is Nothing OrElse cDs.Tables("RobnoTablica") Is Nothing Then
+            Sif.Dispose()
+            Exit Sub
+        End If
 
         RmIzvjestaji1.Tables.Clear()
         ' A DataTable can belong to only one DataSet, so a copy is added before cDs is disposed.
