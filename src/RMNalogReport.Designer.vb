@@ -529,7 +529,7 @@ Partial Class RMNalogReport
         Me.GroupFooter1.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrPageBreak1, Me.XrLabel12, Me.XrLabel13, Me.XrLabel14, Me.XrLabel15, Me.lblUkupno})
         Me.GroupFooter1.HeightF = 24.33332!
         Me.GroupFooter1.Name = "GroupFooter1"
-        Me.GroupFooter1.PageBreak = DevExpress.XtraReports.UI.PageBreak.BeforeBandExceptFirstEntry
+        Me.GroupFooter1.PageBreak = DevExpress.XtraReports.UI.PageBreak.None
         '
         'XrPageBreak1
         '
