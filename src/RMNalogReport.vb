@@ -29,6 +29,7 @@ Public Class RMNalogReport
                 Return
             End If
         Catch ex As Exception
+            CloudRMClient.Abort()
             GlobalServiceMessage("RMNalogReport", ex.ToString)
             Return
         End Try
