@@ -43,6 +43,7 @@ Public Class RMNalogSkladistu
                   End If
                   WSP.Close()
             Catch ex As Exception
+                  WSP.Abort()
                   ' On a service failure the message is shown and construction stops, so the
                   ' report keeps an empty dataset.
                   MsgBox(ex.ToString)
