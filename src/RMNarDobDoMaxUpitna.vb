@@ -156,6 +156,7 @@ Public Class RMNarDobDoMaxUpitna
                 Exit Sub
             End If
         Catch ex As Exception
+            RMServis4.Abort()
             WarningMessage(ex.Message)
             Exit Sub
         End Try
