@@ -384,7 +384,7 @@ Partial Class RMNarucIsporucUpitnaForm
         'btnGore
         '
         Me.btnGore.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnGore.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnGore.DialogResult = System.Windows.Forms.DialogResult.None
         Me.btnGore.ImageOptions.Image = CType(ResourceManager.GetObject("btnGore.ImageOptions.Image"), System.Drawing.Image)
         Me.btnGore.ImageOptions.Location = DevExpress.XtraEditors.ImageLocation.MiddleCenter
         Me.btnGore.Location = New System.Drawing.Point(167, 95)
@@ -395,7 +395,7 @@ Partial Class RMNarucIsporucUpitnaForm
         'btnDole
         '
         Me.btnDole.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnDole.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnDole.DialogResult = System.Windows.Forms.DialogResult.None
         Me.btnDole.ImageOptions.Image = CType(ResourceManager.GetObject("btnDole.ImageOptions.Image"), System.Drawing.Image)
         Me.btnDole.ImageOptions.Location = DevExpress.XtraEditors.ImageLocation.MiddleCenter
         Me.btnDole.Location = New System.Drawing.Point(167, 134)
