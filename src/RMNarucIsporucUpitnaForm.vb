@@ -586,6 +586,8 @@ Public Class RMNarucIsporucUpitnaForm
         Dim pt = New ReportPrintTool(report, False)
         pt.ShowRibbonPreview()
 
+        SetHourGlass(False)
+
     End Sub
 
 End Class
