@@ -46,8 +46,15 @@ Partial Public Class RMNarudzbe
 
     End Sub
 
+    Private NapomenaLokacija As Nullable(Of PointF)
+    Private TrosarinaVidljiva As Boolean
+
     Private Sub GFNaslovi_BeforePrint(sender As Object, e As Printing.PrintEventArgs) Handles GFNaslovi.BeforePrint
 
+        If Not NapomenaLokacija.HasValue Then
+            NapomenaLokacija = fldNapomena.LocationF
+            TrosarinaVidljiva = lblTrosarina.Visible
+        End If
         Dim Uplata As Decimal = Convert.ToDecimal(GetCurrentColumnValue("UPLATA"))
         Dim BezTrosarine As Boolean = Convert.ToBoolean(GetCurrentColumnValue("BEZTROSARINE"))
 
@@ -57,6 +64,11 @@ Partial Public Class RMNarudzbe
             lbsUplata.Visible = False
             sumZaPlatiti.Visible = False
             lbsZaPlatiti.Visible = False
+        Else
+            sumUplata.Visible = True
+            lbsUplata.Visible = True
+            sumZaPlatiti.Visible = True
+            lbsZaPlatiti.Visible = True
         End If
 
         If BezTrosarine Then
@@ -68,6 +80,12 @@ Partial Public Class RMNarudzbe
             ' Moves the note up to the hidden excise label's row so no blank gap is left; X is set
             ' to 0.
             fldNapomena.LocationF = New Point(0, CInt(lblTrosarina.LocationF.Y))
+        Else
+            lblTrosarina.Visible = TrosarinaVidljiva
+            sumTrosarina.Visible = TrosarinaVidljiva
+            lblPrelevman.Visible = TrosarinaVidljiva
+            sumPrelevman.Visible = TrosarinaVidljiva
+            fldNapomena.LocationF = NapomenaLokacija.Value
         End If
 
     End Sub
