@@ -40,6 +40,7 @@ Partial Public Class RMNarudzbe
             DS = AzureWS.PrintNarudzba(gFirmaGUID, FazID, Sort)
             AzureWS.Close()
         Catch ex As Exception
+            AzureWS.Abort()
             Call GlobalServiceMessage("RMNarudzba", ex.ToString)
             Exit Sub
         End Try
