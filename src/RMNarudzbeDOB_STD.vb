@@ -24,6 +24,7 @@ Public Class RMNarudzbeDOB_STD
                 oRtable = oRobno.PrintNarudzbaDOB(gFirmaGUID, CInt(ZagID), xSortBy, sMessage).Tables(0).Copy
                 oRobno.Close()
             Catch ex As Exception
+                oRobno.Abort()
                 GlobalServiceMessage("RMNarudzbaDOB", sMessage & " " & ex.Message)
                 Exit Sub
             End Try
