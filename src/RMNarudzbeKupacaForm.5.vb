@@ -21,9 +21,9 @@ Partial Public Class RMNarudzbeKupacaForm
             Return
         End If
 
-        ' Integer.MinValue is the grid's invalid handle and the auto-filter row holds no order, so
-        ' neither can supply a header ID.
-        If Not (GVZag.FocusedRowHandle = Integer.MinValue Or GVZag.FocusedRowHandle = GridControl.AutoFilterRowHandle) Then
+        ' Integer.MinValue is the grid's invalid handle, and the auto-filter row and group rows hold
+        ' no order, so none of them can supply a header ID.
+        If Not (GVZag.FocusedRowHandle = Integer.MinValue Or GVZag.FocusedRowHandle = GridControl.AutoFilterRowHandle Or GVZag.IsGroupRow(GVZag.FocusedRowHandle)) Then
             ' Make sure the dataset/dataview has a row selected.
             zagid = GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colRMZ_ID)
             ' Status above 1 means the order has already moved on. Editing continues only if the
@@ -462,6 +462,7 @@ Partial Public Class RMNarudzbeKupacaForm
                 KupacLostFocus = False
             End If
             cParner.Close()
+            cParner.Dispose()
 
         End If
         cPartner.Dispose()
@@ -494,6 +495,7 @@ Partial Public Class RMNarudzbeKupacaForm
                 PrimalacLostFocus = False
             End If
             cParneraForma.Close()
+            cParneraForma.Dispose()
 
         End If
         cPartner.Dispose()
@@ -601,6 +603,7 @@ Partial Public Class RMNarudzbeKupacaForm
                     lbnObrJed.Text = ""
                 End If
                 cObrJed.Close()
+                cObrJed.Dispose()
 
             End If
         Else
