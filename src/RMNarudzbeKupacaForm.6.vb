@@ -190,7 +190,7 @@ Partial Public Class RMNarudzbeKupacaForm
                     ' When nothing matches, LocateByValue returns Integer.MinValue, which is
                     ' normalized to -1. An exception thrown by the lookup itself also leaves -1,
                     ' so the entry counts as not duplicated.
-                    rowIndex = viewIzvor.LocateByValue(rowIndex, colIZVOR, tmpTE.EditValue)
+                    rowIndex = viewIzvor.LocateByValue(rowIndex, colIZVOR, Me.myArtikalStruktura.Sifra)
                     If rowIndex = Integer.MinValue Then
                         rowIndex = -1
                     Else
@@ -341,9 +341,9 @@ Partial Public Class RMNarudzbeKupacaForm
         Next
 
         If brojRedova = 1 Then
-            ' With one selected row, the confirmation shows the focused row's document number and
+            ' With one selected row, the confirmation shows the selected row's document number and
             ' date.
-            poruka = GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colRMZ_DOK) & " - " & GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colRMZ_DATDOK)
+            poruka = GVZag.GetRowCellValue(row, colRMZ_DOK) & " - " & GVZag.GetRowCellValue(row, colRMZ_DATDOK)
             ShowYesNo(LR(2362, -1), poruka, LR(21, -1), False)
         ElseIf brojRedova > 1 Then
             poruka = LR(1469, -1)
