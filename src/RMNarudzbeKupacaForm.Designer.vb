@@ -906,6 +906,7 @@ Partial Class RMNarudzbeKupacaForm
         Me.colRMS_ULAZMPV.AppearanceHeader.Options.UseTextOptions = True
         Me.colRMS_ULAZMPV.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
         Me.colRMS_ULAZMPV.DisplayFormat.FormatString = "n2"
+        Me.colRMS_ULAZMPV.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.colRMS_ULAZMPV.FieldName = "RMS_ULAZMPV"
         Me.colRMS_ULAZMPV.Name = "colRMS_ULAZMPV"
         Me.colRMS_ULAZMPV.OptionsColumn.AllowEdit = False
