@@ -52,6 +52,7 @@ Public Class RMNivelacijaReport
                 Exit Sub
             End If
         Catch ex As Exception
+            p_officeCloud.Abort()
             WarningMessage(ex.Message)
             Exit Sub
         End Try
@@ -70,7 +71,9 @@ Public Class RMNivelacijaReport
         End If
         Me.txtDatDok.Text = FormatDateTime(DatDok, DateFormat.ShortDate)
         Me.txtSklad.Text = CType(Sklad, String)
-        Me.txtSkladnaziv.Text = classSklad.cacheSklad.Rows.Find(Sklad)("SKL_NAZIV")
+        If Not pRowSklad Is Nothing Then
+            Me.txtSkladnaziv.Text = pRowSklad("SKL_NAZIV")
+        End If
         FixedResursi()
         Me.txtTitle.Text = LR(1330, -1).ToUpper
         If pVPC = 1 Then
