@@ -24,6 +24,7 @@ Public Class RMNormIzlazReport
             End If
 
         Catch ex As Exception
+            Izvjestaji.Abort()
             modPomocneFunkcije.WarningMessage(ex.Message)
             Return
         End Try
