@@ -133,7 +133,7 @@ Partial Public Class PrijenosniceForm
         End If
         ' An unchanged code keeps the current item and skips the lookup.
         If myOLDSifra = txt.EditValue Then Exit Sub
-        myArtikalStruktura = classCjenovnik.GetArtikalNameEx(txt.Text, CInt(filterSkladista), True)
+        myArtikalStruktura = classCjenovnik.GetArtikalNameEx(txt.Text, If(filterSkladista = "%", 0, CInt(filterSkladista)), True)
 
 
         Dim FormZaPrikaz As CjenovnikForm
@@ -352,8 +352,7 @@ Partial Public Class PrijenosniceForm
         For Each cInd In GVZag.GetSelectedRows
             'Provjera Jel svi imaju prazno DDC
             If IsprvnaVrijednost = "" Then
-                ' RoukovaboID is set from the first selected row only and is the ID passed to
-                ' DeletePrijenosnicu.
+                ' RoukovaboID is set from the first selected row only.
                 RoukovaboID = GVZag.GetRowCellValue(cInd, colRMZ_ID)
                 IsprvnaVrijednost = GVZag.GetRowCellValue(cInd, colRMZ_ID).ToString & "," & GVZag.GetRowCellValue(cInd, colRMZ_OTAC_ID).ToString
             Else
@@ -368,12 +367,16 @@ Partial Public Class PrijenosniceForm
         otacZagID = GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colRMZ_OTAC_ID)
 
         myFazRowIndex = GVZag.FocusedRowHandle
-        classRMZag.DeletePrijenosnicu(RoukovaboID, CheckDDC)
-
-        ' After the delete call, every selected row is removed from the local table without
-        ' reloading.
+        Dim zaBrisanje As New List(Of DataRow)
         For Each cInd In GVZag.GetSelectedRows
-            dtZag.Rows.Remove(GVZag.GetDataRow(cInd))
+            classRMZag.DeletePrijenosnicu(GVZag.GetRowCellValue(cInd, colRMZ_ID), CheckDDC)
+            zaBrisanje.Add(GVZag.GetDataRow(cInd))
+        Next
+
+        ' After the delete calls, every selected row is removed from the local table without
+        ' reloading.
+        For Each red As DataRow In zaBrisanje
+            dtZag.Rows.Remove(red)
         Next
 
         GCZag.RefreshDataSource()
