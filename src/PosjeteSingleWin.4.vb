@@ -104,8 +104,6 @@ Partial Public Class PosjeteSingleWin
             If GCRez.Visible = True Then
                 If deOdRez.Text = "" Then ErrMsg += lblOdRez.Text + vbCrLf
                 If deDoRez.Text = "" Then ErrMsg += lblDoRez.Text + vbCrLf
-                If deOdRez.Text = "" Then ErrMsg += lblOdRez.Text + vbCrLf
-                If deDoRez.Text = "" Then ErrMsg += lblDoRez.Text + vbCrLf
             End If
         End If
 
@@ -291,6 +289,7 @@ Partial Public Class PosjeteSingleWin
 
         ' After a successful save, the form switches to edit mode, so the next save updates
         ' NewDocID instead of inserting again.
+        Dim WasNew As Boolean = IsNew
         IsNew = False
         MyID = NewDocID
 
@@ -318,7 +317,7 @@ Partial Public Class PosjeteSingleWin
 
         End Try
 
-        If Not myCallBack Is Nothing Then myCallBack(NewDocID, IsNew)
+        If Not myCallBack Is Nothing Then myCallBack(NewDocID, WasNew)
         Sviraj("STAVKA")
         Return Saved
     End Function
