@@ -259,14 +259,16 @@ Partial Public Class FaktureForm
                     .Show()
                 End With
             Case 15
-                ' The default answer is "1". Cancel in InputBox returns an empty string, which is
-                ' passed on unchanged.
+                ' The default answer is "1". Cancel in InputBox returns an empty string, and the
+                ' export is then skipped.
                 Dim inputBrojTKM As String = InputBox("Unesite broj TKM/TKV", "lorneTra-EDI", "1")
+                If inputBrojTKM = "" Then Exit Sub
                 ' Cases 15 and 16 differ only in the second argument, False here and True in case
                 ' 16.
                 Call classServisiRM.Servis_ExportDeklaracija(GVZag.GetFocusedRowCellValue(colRMZ_ID), False, vrstaDokumenta, inputBrojTKM)
             Case 16
                 Dim inputBrojTKM As String = InputBox("Unesite broj TKM/TKV", "lorneTra-EDI", "1")
+                If inputBrojTKM = "" Then Exit Sub
                 Call classServisiRM.Servis_ExportDeklaracija(GVZag.GetFocusedRowCellValue(colRMZ_ID), True, vrstaDokumenta, inputBrojTKM)
             Case 17
                 Dim i16 As Short = 0
@@ -590,11 +592,13 @@ Partial Public Class FaktureForm
                 OKMessage("Gotovo!")
             Case 101
                 Dim inputBrojTKM As String = InputBox("Unesite broj TKM/TKV", "lorneTra-EDI", "1")
+                If inputBrojTKM = "" Then Exit Sub
                 ' Cases 101 and 102 are the CSV counterparts of cases 15 and 16, with the same
                 ' False/True switch and a trailing False.
                 Call classServisiRM.Servis_ExportDeklaracijaCSV(GVZag.GetFocusedRowCellValue(colRMZ_ID), False, vrstaDokumenta, inputBrojTKM, False)
             Case 102
                 Dim inputBrojTKM As String = InputBox("Unesite broj TKM/TKV", "lorneTra-EDI", "1")
+                If inputBrojTKM = "" Then Exit Sub
                 Call classServisiRM.Servis_ExportDeklaracijaCSV(GVZag.GetFocusedRowCellValue(colRMZ_ID), True, vrstaDokumenta, inputBrojTKM, False)
             Case 5, 6, 7
         End Select
