@@ -465,4 +465,26 @@ Public Class JobsOstaloTests
         End Using
     End Sub
 
+    ' Business premises (realPoslovni): the object's only premises deleted (answered yes) empties the list, and Edit
+    ' then opens no premises; the list stays.
+    <Fact>
+    Public Sub RealPoslovniProstoriEditAfterDeletingTheLastPremisesOpensNothing()
+        Using f = Glavna()
+            RealObjekat(f, "1", "Poslovni centar")
+            Dim p = Otvori(Of PoslovniProstoriForm)(f, f.rpREAL, f.realPoslovni)
+            Klik(p.btnNovi)
+            p.txtBroj.Text = "101"
+            p.txtNaziv.Text = "Ured prizemlje"
+            p.cePovrsina.EditValue = 40D
+            p.cboObrJed.EditValue = "1"
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(p.btnPrintaj)))
+            Assert.Equal(1, p.GView.RowCount)
+            Assert.Equal(1, JobsHotelTests.Da(Sub() Klik(p.btnBrisi)))
+            Assert.Equal(0, p.GView.RowCount)
+            Klik(p.btnIzmjeni)
+            Assert.True(p.GCPoslovni.Visible)
+            p.Close()
+        End Using
+    End Sub
+
 End Class
