@@ -355,4 +355,31 @@ Public Class JobsPodforme3Tests
         End Using
     End Sub
 
+    ' The articles' text replacement in the names (option 15) with the new text left empty sends nothing: the name stays.
+    <Fact>
+    Public Sub ArtikliNameReplacementWithAnEmptyNewTextLeavesTheNames()
+        server.Stop()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, CStr(Artikli("Skladista")), IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+        Artikli("Tarife") : Artikli("Grupe")
+        Using f = Glavna()
+            classArtikal.QueueArtikli(1) : classSklad.QueueSklad(1) : classSklad.QueueSkladUserRights(1) : classCjenovnik.QueueSkladCijene_Stream(1)
+            Dim a = Otvori(Of ArtikliForm)(f, f.rpSIF, f.SIFArtikli)
+            Klik(a.btnNovi)
+            a.txtSifra.Text = "A100" : a.txtNaziv.Text = "Hljeb bijeli" : a.txtJM.Text = "kom"
+            a.LookUpGrupa.EditValue = 2 : a.LookUpTarifa.EditValue = "E"
+            Klik(a.btnPrintaj)
+            Assert.True(SacekajDok(Function() classArtikal.cacheArtikli.Rows.Contains("A100")))
+            UDijalogu(Of PrijevodForm)(Sub() a.cboOpcije.EditValue = 15S,
+                                       Sub(d)
+                                           d.txtPrevediIz.Text = "bijeli"
+                                           Klik(d.btnSnimi)
+                                       End Sub)
+            Sacekaj()
+            classArtikal.QueueArtikli(1)
+            Assert.Equal("Hljeb bijeli", CStr(classArtikal.cacheArtikli.Rows.Find("A100")("ART_NAZIV")))
+            a.Close()
+        End Using
+    End Sub
+
 End Class
