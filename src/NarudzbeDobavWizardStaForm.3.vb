@@ -29,27 +29,27 @@ Partial Public Class NarudzbeDobavWizardStaForm
         ' content.
         If globDS.Tables.Contains("Stanja") = True Then
             Dim dv1 As New DataView(globDS.Tables("Stanja"))
-            dv1.RowFilter = "RMS_SIFRA='" & zaSifru & "'"
+            dv1.RowFilter = "RMS_SIFRA='" & Replace(zaSifru, "'", "''") & "'"
             GCSkladista.DataSource = dv1.ToTable
         End If
         If globDS.Tables.Contains("StanjaZamjenskih") = True Then
             Dim dv2 As New DataView(globDS.Tables("StanjaZamjenskih"))
             ' Lists the other articles of the same substitute group and leaves the article itself
             ' out.
-            dv2.RowFilter = "SIFRA<>'" & zaSifru & "' AND ZAMJENSKAGRUPA='" & GVArtikli.GetRowCellValue(myRowIndex, colART_ZAMJENSKI) & "'"
+            dv2.RowFilter = "SIFRA<>'" & Replace(zaSifru, "'", "''") & "' AND ZAMJENSKAGRUPA='" & GVArtikli.GetRowCellValue(myRowIndex, colART_ZAMJENSKI) & "'"
             GCZamjenski.DataSource = dv2.ToTable
         End If
         Dim pdv, ndv As Data.DataView
         Dim PDT, NDT, ULDT, IsDT As DataTable
         If globDS.Tables.Contains("Prodaja") = True Then
 
-            pdv = New DataView(globDS.Tables("Prodaja"), "RMS_SIFRA='" & zaSifru & "'", "KLJUC", DataViewRowState.CurrentRows)
+            pdv = New DataView(globDS.Tables("Prodaja"), "RMS_SIFRA='" & Replace(zaSifru, "'", "''") & "'", "KLJUC", DataViewRowState.CurrentRows)
             PDT = New DataTable("Prodaja")
             PDT = pdv.ToTable
             ' The key allows Rows.Find by month. KLJUC must be unique per article here, otherwise
             ' setting the key throws.
             PDT.PrimaryKey = {PDT.Columns("KLJUC")}
-            ndv = New DataView(globDS.Tables("Nabava"), "RMS_SIFRA='" & zaSifru & "'", "KLJUC", DataViewRowState.CurrentRows)
+            ndv = New DataView(globDS.Tables("Nabava"), "RMS_SIFRA='" & Replace(zaSifru, "'", "''") & "'", "KLJUC", DataViewRowState.CurrentRows)
             NDT = New DataTable("Nabava")
             NDT = ndv.ToTable
             NDT.PrimaryKey = {NDT.Columns("KLJUC")}
@@ -147,7 +147,7 @@ Partial Public Class NarudzbeDobavWizardStaForm
             sb.AppendLine(FormatNumber(sumIprod, 0).ToString.PadLeft(11, " "))
             If globDS.Tables.Contains("ZadnjaNabavka") = True Then
                 Dim dv5 As New DataView(globDS.Tables("ZadnjaNabavka"))
-                dv5.RowFilter = "RMS_SIFRA='" & zaSifru & "'"
+                dv5.RowFilter = "RMS_SIFRA='" & Replace(zaSifru, "'", "''") & "'"
                 If dv5.Count > 0 Then
                     sb.AppendLine("            Zadnja Nabavka")
                     ' Only the first matching row is used. The view sets no sort, so "first"
@@ -164,7 +164,7 @@ Partial Public Class NarudzbeDobavWizardStaForm
             End If
             If globDS.Tables.Contains("Neisporuceno") = True Then
                 Dim dv4 As New DataView(globDS.Tables("Neisporuceno"))
-                dv4.RowFilter = "RMS_SIFRA='" & zaSifru & "'"
+                dv4.RowFilter = "RMS_SIFRA='" & Replace(zaSifru, "'", "''") & "'"
                 If dv4.Count > 0 Then
                     ' The first matching row gives the undelivered quantity. If no row matches, 0
                     ' is shown.
