@@ -7,7 +7,7 @@ Partial Public Class NarudzbeDobavWizardStaForm
     Private Sub GetFC_I_NC(zaSifru As String, ByRef NC As Decimal, ByRef FC As Decimal)
         If globDS.Tables.Contains("ZadnjaNabavka") Then
             Dim dv As New DataView(globDS.Tables("ZadnjaNabavka"))
-            dv.RowFilter = "RMS_SIFRA='" + zaSifru + "'"
+            dv.RowFilter = "RMS_SIFRA='" + Replace(zaSifru, "'", "''") + "'"
             If dv.Count > 0 Then
                 ' Values are rounded to gNC decimals; if the table or the row is missing, NC and
                 ' FC keep what the caller passed in.
