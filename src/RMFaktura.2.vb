@@ -367,7 +367,7 @@ Partial Public Class RMFaktura
         ElseIf PodVD = "Reklamirana faktura" Then
             lblFakturirao.Text = LR(1533)
             lblDPO.Text = LR(933) & ":"
-            lblFiskalni.Text = "BF:" & DS.Tables("Faktura").Rows(0).Item("KO") & "  RF:" & DS.Tables("Faktura").Rows(0).Item("FISKLANI_ISJECAK")
+            If DS.Tables("Faktura").Rows.Count > 0 Then lblFiskalni.Text = "BF:" & DS.Tables("Faktura").Rows(0).Item("KO") & "  RF:" & DS.Tables("Faktura").Rows(0).Item("FISKLANI_ISJECAK")
         ElseIf PodVD = "PovratDobavljacu" Then
             lblKupac.Text = LR(497)
             lblOtpremnica.Text = LR(1276)
