@@ -316,14 +316,13 @@ Partial Public Class RMFakturaJUR
         ' also suppresses the tax summary further down.
         If PodVD = "Normalna faktura" Then
             lblDPO.Text = LR(933) & ":"
-            ' Row 0 is read here, so the Faktura table must hold at least one row.
-            lblFiskalni.Text = "BF:" & RMIzvDS.Tables("Faktura").Rows(0).Item("FISKLANI_ISJECAK")
+            If RMIzvDS.Tables("Faktura").Rows.Count > 0 Then lblFiskalni.Text = "BF:" & RMIzvDS.Tables("Faktura").Rows(0).Item("FISKLANI_ISJECAK")
         ElseIf PodVD = "Avansna faktura" Then
             lblDPO.Text = LR(933) & ":"
             lblFiskalni.Text = String.Empty
         ElseIf PodVD = "Reklamirana faktura" Then
             lblDPO.Text = LR(933) & ":"
-            lblFiskalni.Text = "BF:" & RMIzvDS.Tables("Faktura").Rows(0).Item("KO") & "  RF:" & RMIzvDS.Tables("Faktura").Rows(0).Item("FISKLANI_ISJECAK")
+            If RMIzvDS.Tables("Faktura").Rows.Count > 0 Then lblFiskalni.Text = "BF:" & RMIzvDS.Tables("Faktura").Rows(0).Item("KO") & "  RF:" & RMIzvDS.Tables("Faktura").Rows(0).Item("FISKLANI_ISJECAK")
         Else
             lblDPO.Text = LR(2899) & ":"
             lblFiskalni.Text = String.Empty
