@@ -750,4 +750,21 @@ Public Class JobsSifTests
         Assert.Equal("Racunari", Polje(classCarinskeTarife.cacheCarinskeTarife, "CT_ID", "8471", "CT_NAZIV"))
     End Sub
 
+    ' A truck travel order's capacity typed with its unit ("3 t"): leaving the field writes it back as 0.00 and the total
+    ' mass is the 2 seats alone, 2.00, instead of the screen failing on the text.
+    <Fact>
+    Public Sub PutniTeretniTotalMassTakesACapacityWithItsUnitAsZero()
+        Using f = Glavna()
+            Dim p = OtvoriSa(Of PutniVozilaTeretniForm)(f, f.rpALATI, f.ALPutniTeretni)
+            Klik(p.btnNovi)
+            p.txtPV_SJEDISTA.Text = "2"
+            p.txtPV_NOSIVOST.Text = "3 t"
+            JobsBezMenija2Tests.NapustiPolje(p.txtPV_NOSIVOST)
+            Assert.Equal(FormatNumber(0, 2), p.txtPV_NOSIVOST.Text)
+            Assert.Equal(FormatNumber(2, 2), p.txtPV_UKUPNAMASA.Text)
+            Klik(p.btnIzlaz)
+            Klik(p.btnIzlaz)
+        End Using
+    End Sub
+
 End Class
