@@ -58,9 +58,8 @@ Public Class RMInvListaReport
 
         lblSkladiste.Text = LR(1040) & ":"
         txtSklad.Text = Sklad
-        ' Sklad must be a key in cacheSklad; otherwise Find returns Nothing and the indexer
-        ' throws.
-        txtSkladNaziv.Text = cacheSklad.Rows.Find(Sklad)("SKL_NAZIV")
+        Dim SkladRow As DataRow = cacheSklad.Rows.Find(Sklad)
+        If SkladRow IsNot Nothing Then txtSkladNaziv.Text = SkladRow("SKL_NAZIV")
 
         lblRBR.Text = LR(481)
         lblSifra.Text = LR(181)
