@@ -400,6 +400,7 @@ Public Class RMKarticeRobeUpitna
 
         Dim printTool As PrintTool = New ReportPrintTool(ReportToPrint, False)
         printTool.ShowRibbonPreview()
+        SetHourGlass(False)
 
     End Sub
 
