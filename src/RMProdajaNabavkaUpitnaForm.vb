@@ -16,6 +16,7 @@ Public Class RMProdajaNabavkaUpitnaForm
 
     Friend myPosiljalac As modConstants.KarticePosiljalac
     Friend myVS As VrsteSkladista
+    Private pocetniVS As VrsteSkladista
     Dim selektKupDob As GridCheckMarkSelection
     Dim selektGrupa As GridCheckMarkSelection
     Dim selektSklad As GridCheckMarkSelection
@@ -34,6 +35,7 @@ Public Class RMProdajaNabavkaUpitnaForm
     Private Sub RMProdajaNabavkaUpitnaForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         SetHourGlass(True)
         isLoading = True
+        pocetniVS = myVS
         Call Resursi()
         Call PopulateCetiriGrida()
         Call PopulateCheckList()
@@ -109,9 +111,13 @@ Public Class RMProdajaNabavkaUpitnaForm
     End Sub
     Private Sub chkSvaSkladista_CheckedChanged(sender As Object, e As EventArgs) Handles chkSvaSkladista.CheckedChanged
         If Not isLoading Then
-            ' Zero is passed to PopulateGridSklad as the warehouse type. myVS stays 0 afterwards,
-            ' so later refills and the help button see 0 as well.
-            If myVS <> 0 Then myVS = 0
+            ' Zero (all warehouses) while checked; clearing the box restores the type the form was
+            ' opened with.
+            If chkSvaSkladista.Checked Then
+                myVS = 0
+            Else
+                myVS = pocetniVS
+            End If
             Call PopulateSklad()
         End If
     End Sub
