@@ -2,6 +2,7 @@ Imports DevExpress.XtraEditors.Controls
 
 Public Class RMRealizacijaUpitna
     Friend myVS As VrsteSkladista
+    Private pocetniVS As VrsteSkladista
 
     ''' <summary>
     ''' This flag stops the change handlers from repopulating grids or overwriting dates while Load
@@ -31,6 +32,7 @@ Public Class RMRealizacijaUpitna
     Private Sub RMRealizacijaUpitna_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         SetHourGlass(True)
         isLoading = True
+        pocetniVS = myVS
 
         ' Namjestam resurse
         Resursi()
@@ -746,13 +748,17 @@ Public Class RMRealizacijaUpitna
     End Sub
 
     ''' <summary>
-    ''' Checking or clearing the box sets myVS to 0 and reloads all three grids, which resets their
-    ''' selection to all rows. myVS is not restored when the box is cleared.
+    ''' Checking the box sets myVS to 0, clearing it restores the type the form was opened with; both
+    ''' reload all three grids, which resets their selection to all rows.
     ''' </summary>
     Private Sub chkSvaSkladista_CheckedChanged(sender As Object, e As EventArgs) Handles chkSvaSkladista.CheckedChanged
         If isLoading Then Exit Sub
 
-        If myVS <> 0 Then myVS = 0
+        If chkSvaSkladista.Checked Then
+            myVS = 0
+        Else
+            myVS = pocetniVS
+        End If
 
         ' Ponovo punim grid
         PopulateTriGrida()
