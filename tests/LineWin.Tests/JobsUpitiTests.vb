@@ -574,4 +574,29 @@ Public Class JobsUpitiTests
         End Using
     End Sub
 
+    ' The all-warehouses box of the goods' value cards (btnVPKarticeRobe) and of the sales by buyer (btnVPProdajaPoKupcima):
+    ' ticked, the grid lists every warehouse; cleared again, only the page's wholesale warehouses 1 and 4.
+    <Fact>
+    Public Sub AllWarehousesBoxClearedListsThePagesWarehousesAgain()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim k = Otvori(Of RMKarticeRobeUpitna)(f, f.rpVP, f.btnVPKarticeRobe)
+            Ucitana(k)
+            k.chkSvaSkladista.Checked = True
+            Assert.Equal("1,2,3,4", String.Join(",", Enumerable.Range(0, k.GView.RowCount).Select(Function(i) Convert.ToString(k.GView.GetRowCellValue(i, "SKL_ID")))))
+            k.chkSvaSkladista.Checked = False
+            Assert.Equal("1,4", String.Join(",", Enumerable.Range(0, k.GView.RowCount).Select(Function(i) Convert.ToString(k.GView.GetRowCellValue(i, "SKL_ID")))))
+            ZatvoriPoruke(Sub() k.Close())
+            k.Dispose()
+            Dim p = Otvori(Of RMProdajaNabavkaUpitnaForm)(f, f.rpVP, f.btnVPProdajaPoKupcima)
+            Ucitana(p)
+            p.chkSvaSkladista.Checked = True
+            Assert.Equal("1,2,3,4", String.Join(",", Enumerable.Range(0, p.GView.RowCount).Select(Function(i) Convert.ToString(p.GView.GetRowCellValue(i, "SKL_ID")))))
+            p.chkSvaSkladista.Checked = False
+            Assert.Equal("1,4", String.Join(",", Enumerable.Range(0, p.GView.RowCount).Select(Function(i) Convert.ToString(p.GView.GetRowCellValue(i, "SKL_ID")))))
+            ZatvoriPoruke(Sub() p.Close())
+            p.Dispose()
+        End Using
+    End Sub
+
 End Class
