@@ -254,4 +254,20 @@ Public Class JobsIzvjestajiTests
                End Sub)
     End Sub
 
+    ' The realization's all-warehouses box (btnVPRealizacija): ticked, the grid lists every warehouse; cleared again, only
+    ' the page's wholesale warehouses 1 and 4.
+    <Fact>
+    Public Sub RealizationAllWarehousesBoxClearedListsThePagesWarehousesAgain()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim r = Otvori(Of RMRealizacijaUpitna)(f, f.rpVP, f.btnVPRealizacija)
+            JobsInventureTests.Ucitana(r)
+            r.chkSvaSkladista.Checked = True
+            Assert.Equal("1,2,3,4", Skladista(r.GView))
+            r.chkSvaSkladista.Checked = False
+            Assert.Equal("1,4", Skladista(r.GView))
+            ZatvoriPoruke(Sub() r.Close())
+        End Using
+    End Sub
+
 End Class
