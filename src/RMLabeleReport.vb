@@ -120,8 +120,8 @@ Public Class RMLabeleReport
                         novired("RMS_UNESENIBARKOD") = " "
                         novired("ART_PAKOVANJE") = 1
                         novired("ART_JM") = foundRowSC("ART_JM")
-                        novired("RMS_VPC") = foundRowSC("SKC_CIJENABEZ")
-                        novired("RMS_MPC") = foundRowSC("SKC_CIJENASA")
+                        novired("RMS_VPC") = If(VS <> 2 AndAlso Not KaoMPC, foundRowSC("SKC_CIJENASA"), foundRowSC("SKC_CIJENABEZ"))
+                        novired("RMS_MPC") = If(VS <> 2 AndAlso Not KaoMPC, foundRowSC("SKC_CIJENABEZ"), foundRowSC("SKC_CIJENASA"))
                         Ds.Tables(0).Rows.Add(novired)
                     End If
                 End If
