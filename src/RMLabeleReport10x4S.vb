@@ -140,7 +140,7 @@ Public Class RMLabeleReport10x4S
                         NewRow.Item("ART_PAKOVANJE") = 1
                         NewRow.Item("ART_JM") = REX.Item("ART_JM")
                         NewRow.Item("RMS_VPC") = REX.Item("SKC_CIJENABEZ")
-                        NewRow.Item("RMS_MPC") = REX.Item("SKC_CIJENASA")
+                        NewRow.Item("RMS_MPC") = If(VS <> 2 AndAlso KaoMPC = False, REX.Item("SKC_CIJENABEZ"), REX.Item("SKC_CIJENASA"))
                         DS.Tables(0).Rows.Add(NewRow)
                     End If
             End If
