@@ -142,7 +142,7 @@ Public Class RMLabeleReport12x5
                         R1("ART_PAKOVANJE") = 1
                         R1("ART_JM") = Art("ART_JM")
                         R1("RMS_VPC") = Art("SKC_CIJENABEZ")
-                        R1("RMS_MPC") = Art("SKC_CIJENASA")
+                        R1("RMS_MPC") = If(VS <> 2 AndAlso Not KaoMPC, Art("SKC_CIJENABEZ"), Art("SKC_CIJENASA"))
                         myDataSet.Tables(0).Rows.Add(R1)
                     End If
                 End If
