@@ -153,7 +153,7 @@ Public Class RMLabeleReport12x5BRB
                         NewRow.Item("ART_PAKOVANJE") = 1
                         NewRow.Item("ART_JM") = redak.Item("ART_JM")
                         NewRow.Item("RMS_VPC") = redak.Item("SKC_CIJENABEZ")
-                        NewRow.Item("RMS_MPC") = redak.Item("SKC_CIJENASA")
+                        NewRow.Item("RMS_MPC") = If(VS <> 2 AndAlso Not KaoMPC, redak.Item("SKC_CIJENABEZ"), redak.Item("SKC_CIJENASA"))
                         S.Tables(0).Rows.Add(NewRow)
                     End If
                 End If
