@@ -126,7 +126,7 @@ Public Class RMLabeleReport12x5D
                         rr("ART_PAKOVANJE") = 1
                         rr("ART_JM") = rw1("ART_JM")
                         rr("RMS_VPC") = rw1("SKC_CIJENABEZ")
-                        rr("RMS_MPC") = rw1("SKC_CIJENASA")
+                        rr("RMS_MPC") = If(VS <> 2 AndAlso KaoMPC = False, rw1("SKC_CIJENABEZ"), rw1("SKC_CIJENASA"))
                         DS.Tables(0).Rows.Add(rr)
                     End If
                 End If
