@@ -191,7 +191,7 @@ Public Class RMLabeleReport12x5DM
                         drNew("ART_PAKOVANJE") = 1
                         drNew("ART_JM") = foundRow("ART_JM")
                         drNew("RMS_VPC") = foundRow("SKC_CIJENABEZ")
-                        drNew("RMS_MPC") = foundRow("SKC_CIJENASA")
+                        drNew("RMS_MPC") = If(VS <> 2 AndAlso Not KaoMPC, foundRow("SKC_CIJENABEZ"), foundRow("SKC_CIJENASA"))
                         mDataSet.Tables(0).Rows.Add(drNew)
                     End If
                     'dohvati podatke o cijeni
