@@ -113,8 +113,8 @@ Public Class RMLabeleReport12x5PK
                         Exit For
                     End If
                 Next j
-                ' Rows added here come after the barcode and price steps, so they keep price-list
-                ' prices and a blank barcode.
+                ' Rows added here come after the barcode and price steps, so they get a blank barcode
+                ' and the same price rule.
                 If (is_Added = False) Then
                     SkladCijene(0) = Sklad
                     SkladCijene(1) = DT.Rows(i).Item("SKC_SIFRA")
@@ -131,14 +131,13 @@ Public Class RMLabeleReport12x5PK
                         dr("ART_PAKOVANJE") = 1
                         dr("ART_JM") = SkladCijenaDR.Item("ART_JM")
                         dr("RMS_VPC") = SkladCijenaDR.Item("SKC_CIJENABEZ")
-                        dr("RMS_MPC") = SkladCijenaDR.Item("SKC_CIJENASA")
+                        dr("RMS_MPC") = If(VS <> 2 AndAlso Not KaoMPC, SkladCijenaDR.Item("SKC_CIJENABEZ"), SkladCijenaDR.Item("SKC_CIJENASA"))
                         IZVJESTAJI1.Tables(0).Rows.Add(dr)
                     End If
                 End If
             Next i
         End If
 
-        Dim BrojRedova As Integer = IZVJESTAJI1.Tables(0).Rows.Count
         If (isPaketi) Then
             For i = 0 To IZVJESTAJI1.Tables(0).Rows.Count - 1
                 If ((IZVJESTAJI1.Tables(0).Rows(i).Item("RMS_ULAZ") + IZVJESTAJI1.Tables(0).Rows(i).Item("RMS_IZLAZ")) <> 0D) Then
@@ -158,12 +157,11 @@ Public Class RMLabeleReport12x5PK
             Next i
         End If
 
-        If (isKolicinske) Then
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If (isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing)) Then
             If (DT Is Nothing) Then 'Kolicina brojevi
 
-                ' Only rows present before the packaging pass are visited, so its copies are not
-                ' multiplied again by their quantity.
-                For i = 0 To BrojRedova - 1
+                For i = 0 To IZVJESTAJI1.Tables(0).Rows.Count - 1
                     If VD = 72 Then
                         If CInt(IZVJESTAJI1.Tables(0).Rows(i).Item("RMS_ZAVISNI_NIV")) > 0 Then
                             For j = 2 To IZVJESTAJI1.Tables(0).Rows(i).Item("RMS_ZAVISNI_NIV")
