@@ -149,7 +149,7 @@ Public Class RMLabeleReport13x5EM
                         RowToAdd("ART_PAKOVANJE") = 1
                         RowToAdd("ART_JM") = SkladArtikalCijena("ART_JM")
                         RowToAdd("RMS_VPC") = SkladArtikalCijena("SKC_CIJENABEZ")
-                        RowToAdd("RMS_MPC") = SkladArtikalCijena("SKC_CIJENASA")
+                        RowToAdd("RMS_MPC") = If(VS <> 2 AndAlso Not KaoMPC, SkladArtikalCijena("SKC_CIJENABEZ"), SkladArtikalCijena("SKC_CIJENASA"))
                         ds.Tables(0).Rows.Add(RowToAdd)
                     End If
                 End If
