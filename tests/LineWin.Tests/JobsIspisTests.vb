@@ -276,4 +276,31 @@ Public Class JobsIspisTests
         Assert.Equal(1, r.Pages.Count)
     End Sub
 
+    ' The same list's labels in the layouts RMLabeleReport, 12x5 and 13x5DK (wholesale prices VS 1): A3, added
+    ' from the program's price cache, prints its wholesale 20 in fldMPC (RMS_MPC) as A1 from the service does, not 23.40.
+    <Fact>
+    Public Sub ListLabelsFromThePriceCachePrintTheWholesalePriceInEachLayout()
+        Pokreni(JobsAlatiTests.Podaci())
+        JobsAlatiTests.Sifre()
+        Assert.True(SacekajDok(Function() classCjenovnik.cacheSkladCijene IsNot Nothing AndAlso classCjenovnik.cacheSkladCijene.Rows.Find(New Object() {1, "A1"}) IsNot Nothing))
+        Dim c = classCjenovnik.cacheSkladCijene.NewRow()
+        c("SKC_SKLADISTE") = 1 : c("SKC_SIFRA") = "A3" : c("SKC_CIJENABEZ") = 20 : c("SKC_CIJENASA") = 23.4 : c("ART_NAZIV") = "Kutija" : c("ART_JM") = "kom"
+        classCjenovnik.cacheSkladCijene.Rows.Add(c)
+        Try
+            Dim dt As New DataTable
+            dt.Columns.Add("SKC_SIFRA") : dt.Columns.Add("PLU", GetType(Integer)) : dt.Columns.Add("KOL", GetType(Integer))
+            dt.Rows.Add("A1", 1, 1) : dt.Rows.Add("A3", 3, 1)
+            Dim tablice As New Dictionary(Of String, DataTable) From {
+                {"RMLabeleReport", New RMLabeleReport(0, 1, "", False, False, dt, 1S).RmIzvjestaji1.Tables("RobnoTablica")},
+                {"RMLabeleReport12x5", New RMLabeleReport12x5(0, 1, "", False, False, dt, 1S).RmIzvjestaji1.Tables("RobnoTablica")},
+                {"RMLabeleReport13x5DK", New RMLabeleReport13x5DK(0, 1, "", False, False, dt, 1S).RmIzvjestaji1.Tables("RobnoTablica")}}
+            For Each t In tablice
+                Assert.True(10D = CDec(t.Value.Select("RMS_SIFRA = 'A1'").Single()("RMS_MPC")), t.Key & " A1")
+                Assert.True(20D = CDec(t.Value.Select("RMS_SIFRA = 'A3'").Single()("RMS_MPC")), t.Key & " A3")
+            Next
+        Finally
+            classCjenovnik.cacheSkladCijene.Rows.Remove(c)
+        End Try
+    End Sub
+
 End Class
