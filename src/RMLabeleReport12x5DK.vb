@@ -27,7 +27,9 @@ Public Class RMLabeleReport12x5DK
                     Exit Sub
                 End If
             Catch ex As Exception
+                CloudRMServisiPrint.Abort()
                 GlobalServiceMessage("RMLabeleReport12x5", ex.ToString)
+                Exit Sub
             End Try
         Else
             Try
@@ -46,7 +48,9 @@ Public Class RMLabeleReport12x5DK
                     Exit Sub
                 End If
             Catch ex As Exception
+                CloudRMServisiPrint.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
         End If
 
@@ -68,6 +72,8 @@ Public Class RMLabeleReport12x5DK
                 Try
                     DS.Tables(0).Rows(i)("RMS_UNESENIBARKOD") = obj.DajPrviBarKod_LINQ
                 Catch ex As Exception
+                    obj.Dispose()
+                    GlobalServiceMessage("RMLabeleReport12x5", ex.ToString)
                     Exit Sub
                 End Try
                 obj.Dispose()
@@ -120,7 +126,7 @@ Public Class RMLabeleReport12x5DK
                         rr("ART_PAKOVANJE") = 1
                         rr("ART_JM") = rw1("ART_JM")
                         rr("RMS_VPC") = rw1("SKC_CIJENABEZ")
-                        rr("RMS_MPC") = rw1("SKC_CIJENASA")
+                        rr("RMS_MPC") = If(VS <> 2 AndAlso KaoMPC = False, rw1("SKC_CIJENABEZ"), rw1("SKC_CIJENASA"))
                         DS.Tables(0).Rows.Add(rr)
                     End If
                 End If
