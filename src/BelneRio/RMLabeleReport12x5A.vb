@@ -87,6 +87,7 @@ Public Class RMLabeleReport12x5A
                     lblKM.Text = ex.Message
                     ' The error text stays in lblKM because the later assignment to it is skipped.
                     ' The dataset stays unfilled.
+                    obj.Dispose()
                     Exit Sub
                 End Try
                 obj.Dispose()
