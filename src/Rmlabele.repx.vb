@@ -38,7 +38,9 @@ Public Class RMLabeleReport4x9BD
 
 
             Catch ex As Exception
+                cnLM.Abort()
                 GlobalServiceMessage("RMLabeleReport2x6", ex.ToString)
+                Exit Sub
             End Try
         Else
             Try
@@ -59,8 +61,9 @@ Public Class RMLabeleReport4x9BD
 
 
             Catch ex As Exception
-
+                cnLM.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
 
         End If
@@ -107,8 +110,8 @@ Public Class RMLabeleReport4x9BD
                         drNEW("RMS_UNESENIBARKOD") = " "
                         drNEW("ART_PAKOVANJE") = 1
                         drNEW("ART_JM") = drSKC("ART_JM")
-                        drNEW("RMS_VPC") = drSKC("SKC_CIJENABEZ")
-                        drNEW("RMS_MPC") = drSKC("SKC_CIJENASA")
+                        drNEW("RMS_VPC") = If(VS <> 2 AndAlso Not KaoMPC, drSKC("SKC_CIJENASA"), drSKC("SKC_CIJENABEZ"))
+                        drNEW("RMS_MPC") = If(VS <> 2 AndAlso Not KaoMPC, drSKC("SKC_CIJENABEZ"), drSKC("SKC_CIJENASA"))
                         ds.Tables(0).Rows.Add(drNEW)
                     End If
                 End If
