@@ -103,8 +103,8 @@ Public Class RMLabeleReport2x4C
                         _rowX("ART_NAZIV") = _row("ART_NAZIV")
                         _rowX("RMZ_TKM") = " "
                         _rowX("ART_JM") = _row("ART_JM")
-                        _rowX("RMS_VPC") = _row("SKC_CIJENABEZ")
-                        _rowX("RMS_MPC") = _row("SKC_CIJENASA")
+                        _rowX("RMS_VPC") = If(VS <> 2 AndAlso Not KaoMPC, _row("SKC_CIJENASA"), _row("SKC_CIJENABEZ"))
+                        _rowX("RMS_MPC") = If(VS <> 2 AndAlso Not KaoMPC, _row("SKC_CIJENABEZ"), _row("SKC_CIJENASA"))
                         _rowX("ART_PAKOVANJE") = _Artikal.Pakovanje
                         _rowX("RMS_UNESENIBARKOD") = ""
                         _rowX("ART_NAZIV2") = _Artikal.Naziv2
@@ -121,7 +121,7 @@ Public Class RMLabeleReport2x4C
         ' start at 2.
         If isPaketi Then
             For i = 0 To DS.Tables(0).Rows.Count - 1
-                If DS.Tables(0).Rows(i)("RMS_ULAZ") + DS.Tables(0).Rows(i)("RMS_IZLAZ") <> 0D Then
+                If NullToNula(DS.Tables(0).Rows(i)("RMS_ULAZ")) + NullToNula(DS.Tables(0).Rows(i)("RMS_IZLAZ")) <> 0D Then
                     ' A zero package size is treated as 1 so the division below cannot divide by
                     ' zero. For example, ULAZ 24, IZLAZ 0 and ART_PAKOVANJE 6 give 4 labels: the
                     ' original plus 3 copies.
