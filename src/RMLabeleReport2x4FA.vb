@@ -114,8 +114,8 @@ Public Class RMLabeleReport2x4FA
                         Row("ART_NAZIV") = tmp_row("ART_NAZIV")
                         Row("RMZ_TKM") = " "
                         Row("ART_JM") = tmp_row("ART_JM")
-                        Row("RMS_VPC") = tmp_row("SKC_CIJENABEZ")
-                        Row("RMS_MPC") = tmp_row("SKC_CIJENASA")
+                        Row("RMS_VPC") = If(VS <> 2 AndAlso Not KaoMPC, tmp_row("SKC_CIJENASA"), tmp_row("SKC_CIJENABEZ"))
+                        Row("RMS_MPC") = If(VS <> 2 AndAlso Not KaoMPC, tmp_row("SKC_CIJENABEZ"), tmp_row("SKC_CIJENASA"))
                         Row("ART_PAKOVANJE") = obj.Pakovanje
                         Row("RMS_UNESENIBARKOD") = ""
                         Row("ART_NAZIV2") = obj.Naziv2
@@ -132,7 +132,7 @@ Public Class RMLabeleReport2x4FA
         If isPaketi = True Then
             Dim PAkovanje As Integer
             For Provjera = 0 To tmp_print.Tables(0).Rows.Count - 1
-                If tmp_print.Tables(0).Rows(Provjera)("RMS_ULAZ") + tmp_print.Tables(0).Rows(Provjera)("RMS_IZLAZ") <> 0 Then
+                If NullToNula(tmp_print.Tables(0).Rows(Provjera)("RMS_ULAZ")) + NullToNula(tmp_print.Tables(0).Rows(Provjera)("RMS_IZLAZ")) <> 0 Then
                     If tmp_print.Tables(0).Rows(Provjera)("ART_PAKOVANJE") = 0 Then
                         tmp_print.Tables(0).Rows(Provjera)("ART_PAKOVANJE") = 1
                     End If
