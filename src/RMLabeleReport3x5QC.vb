@@ -75,7 +75,7 @@ Public Class RMLabeleReport3x5QC
 
       Dim dr As DataRow
       Dim rw1 As classArtikal
-      ' Runs after the price swap, so rows added here keep SKC_CIJENASA in RMS_MPC. Listed items
+      ' Runs after the price swap, so rows added here are entered already swapped. Listed items
       ' the service did not return, matched by PLU, are filled from the price cache. Items missing
       ' there too get no label.
       If DT IsNot Nothing Then
@@ -103,8 +103,8 @@ Public Class RMLabeleReport3x5QC
               dr("ART_NAZIV") = SklCij.Item("ART_NAZIV")
               dr("RMZ_TKM") = " "
               dr("ART_JM") = SklCij.Item("ART_JM")
-              dr("RMS_VPC") = SklCij.Item("SKC_CIJENABEZ")
-              dr("RMS_MPC") = SklCij.Item("SKC_CIJENASA")
+              dr("RMS_VPC") = If(VS <> 2 AndAlso Not KaoMPC, SklCij.Item("SKC_CIJENASA"), SklCij.Item("SKC_CIJENABEZ"))
+              dr("RMS_MPC") = If(VS <> 2 AndAlso Not KaoMPC, SklCij.Item("SKC_CIJENABEZ"), SklCij.Item("SKC_CIJENASA"))
               dr("ART_PAKOVANJE") = rw1.Pakovanje
               dr("RMS_UNESENIBARKOD") = ""
               dr("ART_NAZIV2") = rw1.Naziv2
