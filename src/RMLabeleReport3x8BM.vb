@@ -132,7 +132,7 @@ Public Class RMLabeleReport3x8BM
                         dr("ART_PAKOVANJE") = 1
                         dr("ART_JM") = r("ART_JM")
                         dr("RMS_VPC") = r("SKC_CIJENABEZ")
-                        dr("RMS_MPC") = r("SKC_CIJENASA")
+                        dr("RMS_MPC") = If(VS <> 2 AndAlso Not KaoMPC, r("SKC_CIJENABEZ"), r("SKC_CIJENASA"))
 
                         dsPomocna.Tables(0).Rows.Add(dr)
                     End If
@@ -142,7 +142,7 @@ Public Class RMLabeleReport3x8BM
 
         If isPaketi = True Then
             For I = 0 To dsPomocna.Tables(0).Rows.Count - 1
-                If dsPomocna.Tables(0).Rows(I)("RMS_ULAZ") + dsPomocna.Tables(0).Rows(I)("RMS_IZLAZ") <> 0D Then
+                If NullToNula(dsPomocna.Tables(0).Rows(I)("RMS_ULAZ")) + NullToNula(dsPomocna.Tables(0).Rows(I)("RMS_IZLAZ")) <> 0D Then
                     ' A zero package size is set to 1 before the division above.
                     If dsPomocna.Tables(0).Rows(I)("ART_PAKOVANJE") = 0D Then
                         dsPomocna.Tables(0).Rows(I)("ART_PAKOVANJE") = 1
