@@ -146,7 +146,7 @@ Public Class RMLabeleReport3x13
                         newDR("ART_PAKOVANJE") = 1
                         newDR("ART_JM") = DR("ART_JM")
                         newDR("RMS_VPC") = DR("SKC_CIJENABEZ")
-                        newDR("RMS_MPC") = If(VS = 2 OrElse KaoMPC, DR("SKC_CIJENASA"), DR("SKC_CIJENABEZ"))
+                        newDR("RMS_MPC") = If(VS <> 2 AndAlso Not KaoMPC, DR("SKC_CIJENABEZ"), DR("SKC_CIJENASA"))
                         ReportData.Tables(0).Rows.Add(newDR)
                     End If
 
@@ -161,7 +161,7 @@ Public Class RMLabeleReport3x13
             For i = 0 To ReportData.Tables(0).Rows.Count - 1
                 ' Adds one copy fewer than the package count. For example, 24 pieces in packages
                 ' of 6 give 4 labels. A package size of zero counts as 1.
-                If ReportData.Tables(0).Rows(i)("RMS_ULAZ") + ReportData.Tables(0).Rows(i)("RMS_IZLAZ") <> 0D Then
+                If NullToNula(ReportData.Tables(0).Rows(i)("RMS_ULAZ")) + NullToNula(ReportData.Tables(0).Rows(i)("RMS_IZLAZ")) <> 0D Then
                     If ReportData.Tables(0).Rows(i)("ART_PAKOVANJE") = 0D Then ReportData.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
                     Dim BR_PAK As Integer = CInt(ReportData.Tables(0).Rows(i)("RMS_ULAZ") + ReportData.Tables(0).Rows(i)("RMS_IZLAZ")) / ReportData.Tables(0).Rows(i)("ART_PAKOVANJE")
                     For j = 2 To BR_PAK
