@@ -189,7 +189,7 @@ Public Class RMLabeleReport3x4ED
             ' A VB For loop evaluates its end bound once, so copies appended by ImportRow are not
             ' expanded again here.
             For i As Integer = 0 To DS.Tables(0).Rows.Count - 1
-                If DS.Tables(0).Rows(i)("RMS_ULAZ") + DS.Tables(0).Rows(i)("RMS_IZLAZ") <> 0D Then
+                If NullToNula(DS.Tables(0).Rows(i)("RMS_ULAZ")) + NullToNula(DS.Tables(0).Rows(i)("RMS_IZLAZ")) <> 0D Then
                     ' A packaging of 0 is treated as 1 to avoid dividing by zero.
                     If DS.Tables(0).Rows(i)("ART_PAKOVANJE") = 0D Then
                         DS.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
