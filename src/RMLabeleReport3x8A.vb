@@ -142,13 +142,8 @@ Public Class RMLabeleReport3x8A
 
                         ' These rows are added after the swap, so their prices are placed the
                         ' same way the swap places them.
-                        If VS <> 2 AndAlso KaoMPC = False Then
-                            RED("RMS_VPC") = RED_CJ("SKC_CIJENASA")
-                            RED("RMS_MPC") = RED_CJ("SKC_CIJENABEZ")
-                        Else
-                            RED("RMS_VPC") = RED_CJ("SKC_CIJENABEZ")
-                            RED("RMS_MPC") = RED_CJ("SKC_CIJENASA")
-                        End If
+                        RED("RMS_VPC") = If(VS <> 2 AndAlso Not KaoMPC, RED_CJ("SKC_CIJENASA"), RED_CJ("SKC_CIJENABEZ"))
+                        RED("RMS_MPC") = If(VS <> 2 AndAlso Not KaoMPC, RED_CJ("SKC_CIJENABEZ"), RED_CJ("SKC_CIJENASA"))
                         DS1.Tables(0).Rows.Add(RED)
                     End If
                 End If
@@ -159,7 +154,7 @@ Public Class RMLabeleReport3x8A
             ' The loop bound is evaluated once, so copies appended by ImportRow are not copied
             ' again here.
             For I As Integer = 0 To DS1.Tables(0).Rows.Count - 1
-                If DS1.Tables(0).Rows(I)("RMS_ULAZ") + DS1.Tables(0).Rows(I)("RMS_IZLAZ") <> 0D Then
+                If NullToNula(DS1.Tables(0).Rows(I)("RMS_ULAZ")) + NullToNula(DS1.Tables(0).Rows(I)("RMS_IZLAZ")) <> 0D Then
                     If DS1.Tables(0).Rows(I)("ART_PAKOVANJE") = 0D Then
                         DS1.Tables(0).Rows(I)("ART_PAKOVANJE") = 1
                     End If
