@@ -131,13 +131,8 @@ Public Class RMLabeleReport3x8AT
             dr("RMS_UNESENIBARKOD") = " "
             dr("ART_PAKOVANJE") = 1
             dr("ART_JM") = r1("ART_JM")
-            If VS <> 2 AndAlso KaoMPC = False Then
-              dr("RMS_VPC") = r1("SKC_CIJENASA")
-              dr("RMS_MPC") = r1("SKC_CIJENABEZ")
-            Else
-              dr("RMS_VPC") = r1("SKC_CIJENABEZ")
-              dr("RMS_MPC") = r1("SKC_CIJENASA")
-            End If
+            dr("RMS_VPC") = If(VS <> 2 AndAlso Not KaoMPC, r1("SKC_CIJENASA"), r1("SKC_CIJENABEZ"))
+            dr("RMS_MPC") = If(VS <> 2 AndAlso Not KaoMPC, r1("SKC_CIJENABEZ"), r1("SKC_CIJENASA"))
             ds.Tables(0).Rows.Add(dr)
           End If
 
@@ -153,7 +148,7 @@ Public Class RMLabeleReport3x8AT
       ' VB reads the loop bound once, so appended copies are not revisited here. The quantity step
       ' below does see them and multiplies them again.
       For i = 0 To ds.Tables(0).Rows.Count - 1
-        If ds.Tables(0).Rows(i).Item("RMS_ULAZ") + ds.Tables(0).Rows(i).Item("RMS_IZLAZ") <> 0 Then
+        If NullToNula(ds.Tables(0).Rows(i).Item("RMS_ULAZ")) + NullToNula(ds.Tables(0).Rows(i).Item("RMS_IZLAZ")) <> 0 Then
           If ds.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0 Then
             ds.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
           End If
