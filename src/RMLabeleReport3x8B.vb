@@ -106,7 +106,7 @@ Public Class RMLabeleReport3x8B
 			' The upper bound is read once, so copies appended by ImportRow are not expanded
 			' again.
 			For ii = 0 To ds.Tables(0).Rows.Count - 1
-				If (ds.Tables(0).Rows(ii).Item("RMS_ULAZ") + ds.Tables(0).Rows(ii).Item("RMS_IZLAZ")) <> 0D Then
+				If (NullToNula(ds.Tables(0).Rows(ii).Item("RMS_ULAZ")) + NullToNula(ds.Tables(0).Rows(ii).Item("RMS_IZLAZ"))) <> 0D Then
 					' A package size of zero would divide by zero below, so it is treated as 1.
 					If ds.Tables(0).Rows(ii).Item("ART_PAKOVANJE") = 0D Then
 						ds.Tables(0).Rows(ii).Item("ART_PAKOVANJE") = 1
