@@ -327,4 +327,27 @@ Public Class JobsIspisTests
         End Try
     End Sub
 
+
+    ' The package labels (RMLabeleUpitnaForm's "paketi") of a list whose A3 comes from the program's price cache, which
+    ' carries no quantities: the 3x13 labels are built, one of A1 and one of A3.
+    <Fact>
+    Public Sub PackageLabelsOfAListWithARowFromThePriceCacheAreBuilt()
+        Pokreni(JobsAlatiTests.Podaci())
+        JobsAlatiTests.Sifre()
+        Assert.True(SacekajDok(Function() classCjenovnik.cacheSkladCijene IsNot Nothing AndAlso classCjenovnik.cacheSkladCijene.Rows.Find(New Object() {1, "A1"}) IsNot Nothing))
+        Dim c = classCjenovnik.cacheSkladCijene.NewRow()
+        c("SKC_SKLADISTE") = 1 : c("SKC_SIFRA") = "A3" : c("SKC_CIJENABEZ") = 20 : c("SKC_CIJENASA") = 23.4 : c("ART_NAZIV") = "Kutija" : c("ART_JM") = "kom"
+        classCjenovnik.cacheSkladCijene.Rows.Add(c)
+        Try
+            Dim dt As New DataTable
+            dt.Columns.Add("SKC_SIFRA") : dt.Columns.Add("PLU", GetType(Integer)) : dt.Columns.Add("KOL", GetType(Integer))
+            dt.Rows.Add("A1", 1, 1) : dt.Rows.Add("A3", 3, 1)
+            Dim r As New RMLabeleReport3x13(0, 1, "", False, True, dt, 1S)
+            Dim t = r.RmIzvjestaji1.Tables("RobnoTablica")
+            Assert.Equal({"A1", "A3"}, t.Rows.Cast(Of DataRow)().Select(Function(x) CStr(x("RMS_SIFRA"))).OrderBy(Function(x) x).ToArray())
+        Finally
+            classCjenovnik.cacheSkladCijene.Rows.Remove(c)
+        End Try
+    End Sub
+
 End Class
