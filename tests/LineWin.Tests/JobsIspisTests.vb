@@ -350,4 +350,24 @@ Public Class JobsIspisTests
         End Try
     End Sub
 
+
+    ' The 3x8BM labels (RMLabeleUpitnaForm's first layout) and the 3x8A labels of 24 copies of A1 each fill one A4 sheet
+    ' of 3 x 8: eight rows of the detail band fit between the top and bottom margins.
+    <Fact>
+    Public Sub TwentyFourLabelsOf3x8BMAnd3x8AFillOneSheet()
+        Pokreni(JobsAlatiTests.Podaci())
+        JobsAlatiTests.Sifre()
+        Dim dt As New DataTable
+        dt.Columns.Add("SKC_SIFRA") : dt.Columns.Add("PLU", GetType(Integer)) : dt.Columns.Add("KOL", GetType(Integer))
+        dt.Rows.Add("A1", 1, 24)
+        Dim bm As New RMLabeleReport3x8BM(0, 1, "", True, False, dt, 1S)
+        Assert.Equal(24, bm.RmIzvjestaji1.Tables("RobnoTablica").Rows.Count)
+        bm.CreateDocument()
+        Assert.Equal(1, bm.Pages.Count)
+        Dim a As New RMLabeleReport3x8A(0, 1, "", True, False, dt, 1S)
+        Assert.Equal(24, a.RmIzvjestaji1.Tables("RobnoTablica").Rows.Count)
+        a.CreateDocument()
+        Assert.Equal(1, a.Pages.Count)
+    End Sub
+
 End Class
