@@ -35,7 +35,9 @@ Public Class RMLabeleReport3x9
                     WarningMessage(GreskaString) : Exit Sub
                 End If
             Catch ex As Exception
+                ws.Abort()
                 GlobalServiceMessage("RMLabeleReport3x9", ex.ToString)
+                Exit Sub
             End Try
 
 
@@ -55,7 +57,9 @@ Public Class RMLabeleReport3x9
                     WarningMessage(GreskaString) : Exit Sub
                 End If
             Catch ex As Exception
+                ws.Abort()
                 GlobalServiceMessage("RMLabeleReport3x9", ex.ToString)
+                Exit Sub
             End Try
 
 
@@ -83,6 +87,7 @@ Public Class RMLabeleReport3x9
                     ds.Tables(0).Rows(i)("RMS_UNESENIBARKOD") = NewBarKod.DajPrviBarKod_LINQ
                 Catch ex As Exception
                     lblKM.Text = ex.Message
+                    NewBarKod.Dispose()
                     Exit Sub
                 End Try
                 NewBarKod.Dispose()
@@ -139,7 +144,7 @@ Public Class RMLabeleReport3x9
                         rowNew("ART_PAKOVANJE") = 1
                         rowNew("ART_JM") = foundRow("ART_JM")
                         rowNew("RMS_VPC") = foundRow("SKC_CIJENABEZ")
-                        rowNew("RMS_MPC") = foundRow("SKC_CIJENASA")
+                        rowNew("RMS_MPC") = If(VS <> 2 AndAlso Not KaoMPC, foundRow("SKC_CIJENABEZ"), foundRow("SKC_CIJENASA"))
                         ds.Tables(0).Rows.Add(rowNew)
                     End If
                 End If
@@ -155,7 +160,7 @@ Public Class RMLabeleReport3x9
                 ' because the existing row is already one label. For example, 24 received with a
                 ' pack of 6 adds 3 copies, giving 4 labels. A pack of 0 is first set to 1 so the
                 ' division cannot fail.
-                If ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ") <> 0D Then
+                If NullToNula(ds.Tables(0).Rows(i)("RMS_ULAZ")) + NullToNula(ds.Tables(0).Rows(i)("RMS_IZLAZ")) <> 0D Then
                     If ds.Tables(0).Rows(i)("ART_PAKOVANJE") = 0D Then ds.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
                     For j = 2 To CInt(ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ")) / ds.Tables(0).Rows(i)("ART_PAKOVANJE")
                         ds.Tables(0).ImportRow(ds.Tables(0).Rows(i))
