@@ -38,7 +38,9 @@ Public Class RMLabeleReport1x6
 
                 If Not String.IsNullOrEmpty(strError) Then WarningMessage(strError) : Exit Sub
             Catch ex As Exception
+                cc.Abort()
                 GlobalServiceMessage("RMLabeleReport1x6", ex.ToString)
+                Exit Sub
             End Try
         Else
             Try
@@ -54,7 +56,9 @@ Public Class RMLabeleReport1x6
                 DS1.Dispose()
                 If Not String.IsNullOrEmpty(strError) Then WarningMessage(strError) : Exit Sub
             Catch ex As Exception
+                cc.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
         End If
 
@@ -116,8 +120,8 @@ Public Class RMLabeleReport1x6
                         novired("RMS_UNESENIBARKOD") = " "
                         novired("ART_PAKOVANJE") = 1
                         novired("ART_JM") = foundRowSC("ART_JM")
-                        novired("RMS_VPC") = foundRowSC("SKC_CIJENABEZ")
-                        novired("RMS_MPC") = foundRowSC("SKC_CIJENASA")
+                        novired("RMS_VPC") = If(VS <> 2 AndAlso Not KaoMPC, foundRowSC("SKC_CIJENASA"), foundRowSC("SKC_CIJENABEZ"))
+                        novired("RMS_MPC") = If(VS <> 2 AndAlso Not KaoMPC, foundRowSC("SKC_CIJENABEZ"), foundRowSC("SKC_CIJENASA"))
                         Ds.Tables(0).Rows.Add(novired)
                     End If
                 End If
@@ -132,7 +136,7 @@ Public Class RMLabeleReport1x6
             ' 12, pack 4 gives 12/4 = 3 labels (2 copies). CInt rounds half to even, so 10/4 = 2.5
             ' gives 2 labels.
             For i1 = 0 To Ds.Tables(0).Rows.Count - 1
-                If (Ds.Tables(0).Rows(i1).Item("RMS_ULAZ") + Ds.Tables(0).Rows(i1).Item("RMS_IZLAZ")) <> 0D Then
+                If (NullToNula(Ds.Tables(0).Rows(i1).Item("RMS_ULAZ")) + NullToNula(Ds.Tables(0).Rows(i1).Item("RMS_IZLAZ"))) <> 0D Then
                     If Ds.Tables(0).Rows(i1).Item("ART_PAKOVANJE") = 0D Then
                         Ds.Tables(0).Rows(i1).Item("ART_PAKOVANJE") = 1
                     End If
