@@ -48,7 +48,9 @@ Public Class RMLabeleReport2x1I
                     Exit Sub
                 End If
             Catch ex As Exception
+                objWS.Abort()
                 GlobalServiceMessage("RMLabeleReport2x1I", ex.ToString)
+                Exit Sub
             End Try
         Else
             Try
@@ -70,14 +72,16 @@ Public Class RMLabeleReport2x1I
                 End If
 
             Catch ex As Exception
+                objWS.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
         End If
 
         Dim newMPC As Decimal
         ' For any VS other than 2, unless KaoMPC is set, VPC and MPC are swapped so that the
         ' RMS_MPC binding prints the VPC price with gZ decimals. Rows added from the cache below
-        ' are not swapped.
+        ' are entered already swapped the same way.
         Select Case VS
             Case 2
             Case Else
@@ -118,8 +122,8 @@ Public Class RMLabeleReport2x1I
                         NewRow.Item("ART_NAZIV") = SCrow.Item("ART_NAZIV")
                         NewRow.Item("RMZ_TKM") = " "
                         NewRow.Item("ART_JM") = SCrow.Item("ART_JM")
-                        NewRow.Item("RMS_VPC") = SCrow.Item("SKC_CIJENABEZ")
-                        NewRow.Item("RMS_MPC") = SCrow.Item("SKC_CIJENASA")
+                        NewRow.Item("RMS_VPC") = If(VS <> 2 AndAlso Not KaoMPC, SCrow.Item("SKC_CIJENASA"), SCrow.Item("SKC_CIJENABEZ"))
+                        NewRow.Item("RMS_MPC") = If(VS <> 2 AndAlso Not KaoMPC, SCrow.Item("SKC_CIJENABEZ"), SCrow.Item("SKC_CIJENASA"))
                         NewRow.Item("ART_PAKOVANJE") = artikal.Pakovanje
                         NewRow.Item("RMS_UNESENIBARKOD") = ""
                         NewRow.Item("ART_NAZIV2") = artikal.Naziv2
@@ -131,7 +135,7 @@ Public Class RMLabeleReport2x1I
         End If
         If isPaketi = True Then
             For i = 0 To objDS.Tables(0).Rows.Count - 1
-                If objDS.Tables(0).Rows(i).Item("RMS_ULAZ") + objDS.Tables(0).Rows(i).Item("RMS_IZLAZ") <> 0D Then
+                If NullToNula(objDS.Tables(0).Rows(i).Item("RMS_ULAZ")) + NullToNula(objDS.Tables(0).Rows(i).Item("RMS_IZLAZ")) <> 0D Then
                     ' A package of 0 is treated as 1 so the division below cannot fail.
                     If objDS.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0D Then
                         objDS.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
