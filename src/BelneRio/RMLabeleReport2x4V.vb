@@ -120,7 +120,7 @@ Public Class RMLabeleReport2x4V
         End If
         If isPaketi Then
             For i As Integer = 0 To ds.Tables(0).Rows.Count - 1
-                If (ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ")) <> 0 Then
+                If (NullToNula(ds.Tables(0).Rows(i)("RMS_ULAZ")) + NullToNula(ds.Tables(0).Rows(i)("RMS_IZLAZ"))) <> 0 Then
                     ' A package size of zero is treated as 1 so the division cannot fail and every
                     ' unit gets a label.
                     If ds.Tables(0).Rows(i)("ART_PAKOVANJE") = 0 Then ds.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
