@@ -154,7 +154,7 @@ Public Class RMLabeleReport2x2C2
         If isPaketi Then
             For VRIJ_ID = 0 To ds.Tables(0).Rows.Count - 1
                 ' Rows whose in plus out is zero keep their single label.
-                If ds.Tables(0).Rows(VRIJ_ID).Item("RMS_ULAZ") + ds.Tables(0).Rows(VRIJ_ID).Item("RMS_IZLAZ") <> 0 Then
+                If NullToNula(ds.Tables(0).Rows(VRIJ_ID).Item("RMS_ULAZ")) + NullToNula(ds.Tables(0).Rows(VRIJ_ID).Item("RMS_IZLAZ")) <> 0 Then
                     ' Package 0 becomes 1 so the division below cannot divide by zero.
                     If ds.Tables(0).Rows(VRIJ_ID).Item("ART_PAKOVANJE") = 0 Then
                         ds.Tables(0).Rows(VRIJ_ID).Item("ART_PAKOVANJE") = 1
