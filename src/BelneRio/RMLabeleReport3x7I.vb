@@ -206,7 +206,7 @@ Public Class RMLabeleReport3x7I
             ' read once at the start, so the copies are not expanded again. The Detail band sorts
             ' by RMS_SIFRA, so all labels of one item still print together.
             For br = 0 To ds.Tables(0).Rows.Count - 1
-                If (ds.Tables(0).Rows(br).Item("RMS_ULAZ") + ds.Tables(0).Rows(br).Item("RMS_IZLAZ")) <> 0D Then
+                If (NullToNula(ds.Tables(0).Rows(br).Item("RMS_ULAZ")) + NullToNula(ds.Tables(0).Rows(br).Item("RMS_IZLAZ"))) <> 0D Then
                     If ds.Tables(0).Rows(br).Item("ART_PAKOVANJE") = 0D Then
                         ds.Tables(0).Rows(br).Item("ART_PAKOVANJE") = 1
                     End If
