@@ -110,9 +110,9 @@ Public Class RMLabeleReport2x2C2
             For VRIJ_ID = 0 To DT.Rows.Count - 1
                 rowFound = False
                 For i As Integer = 0 To ds.Tables(0).Rows.Count - 1
-                    ' Items already returned by the service are matched by PLU. Only unmatched
+                    ' Items already returned by the service are matched by code. Only unmatched
                     ' ones are built from the price cache.
-                    If DT.Rows(VRIJ_ID).Item("PLU") = NullToNula(ds.Tables(0).Rows(i).Item("ART_POS_PLUKASE")) Then
+                    If DT.Rows(VRIJ_ID).Item("SKC_SIFRA") = ds.Tables(0).Rows(i).Item("RMS_SIFRA") Then
                         rowFound = True
                         Exit For
                     End If
