@@ -84,9 +84,9 @@ Public Class RMLabeleReport2x4V
             For ir As Integer = 0 To DT.Rows.Count - 1
                 vNadjen = False
                 For i As Integer = 0 To ds.Tables(0).Rows.Count - 1
-                    ' Items the service already returned are matched by PLU and skipped. The rest
+                    ' Items the service already returned are matched by code and skipped. The rest
                     ' are built from the cached store prices.
-                    If DT.Rows(ir)("PLU") = NullToNula(ds.Tables(0).Rows(i)("ART_POS_PLUKASE")) Then
+                    If DT.Rows(ir)("SKC_SIFRA") = ds.Tables(0).Rows(i)("RMS_SIFRA") Then
                         vNadjen = True
                         Exit For
                     End If
