@@ -165,13 +165,13 @@ Public Class RMLabeleReport3x7I
             For br = 0 To DT.Rows.Count - 1
                 RefreshUred = False
                 For c = 0 To ds.Tables(0).Rows.Count - 1
-                    If DT.Rows(br).Item("PLU") = NullToNula(ds.Tables(0).Rows(c).Item("ART_POS_PLUKASE")) Then
+                    If DT.Rows(br).Item("SKC_SIFRA") = ds.Tables(0).Rows(c).Item("RMS_SIFRA") Then
                         RefreshUred = True
                         Exit For
                     End If
                 Next
 
-                ' Only items from DT whose PLU matched no returned row are added, using the cached
+                ' Only items from DT whose code matched no returned row are added, using the cached
                 ' price for the key (Sklad, SKC_SIFRA). Items missing from the cache get no label.
                 If RefreshUred = False Then
                     Dim row As DataRow
