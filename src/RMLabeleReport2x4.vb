@@ -93,7 +93,7 @@ Public Class RMLabeleReport2x4
                     Me.fldMPC.DataBindings(0).FormatString = "{0:n" & gZ & "}"
                 End If
         End Select
-        ' Items from DT whose PLU the service did not return are built from cached store prices
+        ' Items from DT whose code the service did not return are built from cached store prices
         ' keyed by (Sklad, SKC_SIFRA). Items missing from the cache get no label.
         If Not DT Is Nothing Then
             Dim find As Boolean = False
@@ -101,7 +101,7 @@ Public Class RMLabeleReport2x4
             For i = 0 To DT.Rows.Count - 1
                 find = False
                 For C = 0 To objDS.Tables(0).Rows.Count - 1
-                    If DT.Rows(i).Item("PLU") = NullToNula(objDS.Tables(0).Rows(C).Item("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i).Item("SKC_SIFRA") = objDS.Tables(0).Rows(C).Item("RMS_SIFRA") Then
                         find = True
                         Exit For
                     End If
