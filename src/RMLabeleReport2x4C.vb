@@ -72,7 +72,7 @@ Public Class RMLabeleReport2x4C
             Next
             DS.AcceptChanges()
         End If
-        ' List items that the service did not return (matched by PLU against ART_POS_PLUKASE) are
+        ' List items that the service did not return (matched by SKC_SIFRA against RMS_SIFRA) are
         ' rebuilt from the price cache, keyed by (Sklad, SKC_SIFRA). Items missing from the cache
         ' get no label.
         If Not DT Is Nothing Then
@@ -84,7 +84,7 @@ Public Class RMLabeleReport2x4C
             For i = 0 To DT.Rows.Count - 1
                 duplicateX = False
                 For k = 0 To DS.Tables(0).Rows.Count - 1
-                    If DT.Rows(i)("PLU") = NullToNula(DS.Tables(0).Rows(k)("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i)("SKC_SIFRA") = DS.Tables(0).Rows(k)("RMS_SIFRA") Then
                         duplicateX = True
                         Exit For
                     End If
