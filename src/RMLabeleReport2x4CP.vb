@@ -92,7 +92,7 @@ Public Class RMLabeleReport2x4CP
             For i As Int32 = 0 To DT.Rows.Count - 1
                 isArtikalThere = False
                 For j As Int32 = 0 To ds.Tables(0).Rows.Count - 1
-                    If DT.Rows(i).Item("PLU") = NullToNula(ds.Tables(0).Rows(j).Item("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i).Item("SKC_SIFRA") = ds.Tables(0).Rows(j).Item("RMS_SIFRA") Then
                         isArtikalThere = True
                         Exit For
                     End If
