@@ -95,9 +95,9 @@ Public Class RMLabeleReport2x4FA
             For Provjera = 0 To DT.Rows.Count - 1
                 Pronadjen = False
                 For Provjera2 = 0 To tmp_print.Tables(0).Rows.Count - 1
-                    ' Items in DT whose PLU matches no returned ART_POS_PLUKASE are built from the
+                    ' Items in DT whose SKC_SIFRA matches no returned RMS_SIFRA are built from the
                     ' cached warehouse prices; items not in that cache get no label.
-                    If DT.Rows(Provjera)("PLU") = NullToNula(tmp_print.Tables(0).Rows(Provjera2)("ART_POS_PLUKASE")) Then
+                    If DT.Rows(Provjera)("SKC_SIFRA") = tmp_print.Tables(0).Rows(Provjera2)("RMS_SIFRA") Then
                         Pronadjen = True
                         Exit For
                     End If
