@@ -119,7 +119,7 @@ Public Class RMLabeleReport3x13
                 End If
         End Select
 
-        ' Price list rows the service did not return, matched on PLU, are filled from the price
+        ' Price list rows the service did not return, matched on code, are filled from the price
         ' cache by (Sklad, SKC_SIFRA). Codes not found in the cache get no label.
         If DT IsNot Nothing Then
             Dim fondDOK As Boolean = False
@@ -127,7 +127,7 @@ Public Class RMLabeleReport3x13
             For i = 0 To DT.Rows.Count - 1
                 fondDOK = False
                 For j = 0 To ReportData.Tables(0).Rows.Count - 1
-                    If DT.Rows(i)("PLU") = NullToNula(ReportData.Tables(0).Rows(j)("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i)("SKC_SIFRA") = ReportData.Tables(0).Rows(j)("RMS_SIFRA") Then
                         fondDOK = True
                         Exit For
                     End If
