@@ -156,8 +156,8 @@ Public Class RMLabeleReport3x4ED
             For i As Integer = 0 To DT.Rows.Count - 1
                 Nadjen = False
                 For j As Integer = 0 To DS.Tables(0).Rows.Count - 1
-                    ' A missing ART_POS_PLUKASE counts as 0 through NullToNula.
-                    If DT.Rows(i)("PLU") = NullToNula(DS.Tables(0).Rows(j)("ART_POS_PLUKASE")) Then
+                    ' Returned codes carry the "Šifra:" prefix added above.
+                    If DS.Tables(0).Rows(j)("RMS_SIFRA") = "Šifra:" & NullToPrazno(DT.Rows(i)("SKC_SIFRA")) Then
                         Nadjen = True
                         Exit For
                     End If
