@@ -76,7 +76,7 @@ Public Class RMLabeleReport3x5QC
       Dim dr As DataRow
       Dim rw1 As classArtikal
       ' Runs after the price swap, so rows added here are entered already swapped. Listed items
-      ' the service did not return, matched by PLU, are filled from the price cache. Items missing
+      ' the service did not return, matched by code, are filled from the price cache. Items missing
       ' there too get no label.
       If DT IsNot Nothing Then
         Dim ima As Boolean = False
@@ -85,7 +85,7 @@ Public Class RMLabeleReport3x5QC
         For i = 0 To DT.Rows.Count - 1
           ima = False
           For y As Integer = 0 To ds.Tables(0).Rows.Count - 1
-            If DT.Rows(i).Item("PLU") = NullToNula(ds.Tables(0).Rows(y).Item("ART_POS_PLUKASE")) Then
+            If DT.Rows(i).Item("SKC_SIFRA") = ds.Tables(0).Rows(y).Item("RMS_SIFRA") Then
               ima = True
               Exit For
             End If
