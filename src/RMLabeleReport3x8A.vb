@@ -121,7 +121,7 @@ Public Class RMLabeleReport3x8A
             For I As Integer = 0 To DT.Rows.Count - 1
                 POSTOJI = False
                 For J As Integer = 0 To DS1.Tables(0).Rows.Count - 1
-                    If DT.Rows(I)("PLU") = NullToNula(DS1.Tables(0).Rows(J)("ART_POS_PLUKASE")) Then
+                    If DT.Rows(I)("SKC_SIFRA") = DS1.Tables(0).Rows(J)("RMS_SIFRA") Then
                         POSTOJI = True
                         Exit For
                     End If
