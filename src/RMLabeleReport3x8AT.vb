@@ -102,7 +102,7 @@ Public Class RMLabeleReport3x8AT
         End If
     End Select
 
-    ' DT rows whose PLU is not in the result are added from cacheSkladCijene, keyed by store and
+    ' DT rows whose code is not in the result are added from cacheSkladCijene, keyed by store and
     ' code. Codes missing from the cache are skipped.
     If DT IsNot Nothing Then
       Dim tIma As Boolean = False
@@ -110,7 +110,7 @@ Public Class RMLabeleReport3x8AT
       For i = 0 To DT.Rows.Count - 1
         tIma = False
         For j = 0 To ds.Tables(0).Rows.Count - 1
-          If DT.Rows(i).Item("PLU") = NullToNula(ds.Tables(0).Rows(j).Item("ART_POS_PLUKASE")) Then
+          If DT.Rows(i).Item("SKC_SIFRA") = ds.Tables(0).Rows(j).Item("RMS_SIFRA") Then
             tIma = True
             Exit For
           End If
