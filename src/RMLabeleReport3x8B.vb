@@ -67,7 +67,7 @@ Public Class RMLabeleReport3x8B
 			End Try
 		End If
 
-		' Chosen items the service did not return, matched by PLU, are built from the cached store
+		' Chosen items the service did not return, matched by code, are built from the cached store
 		' prices keyed by store and code. Items not in the cache get no label.
 		If Not DT Is Nothing Then
 			Dim lUvecU_DS_je As Boolean = False
@@ -76,7 +76,7 @@ Public Class RMLabeleReport3x8B
 			For ii = 0 To DT.Rows.Count - 1
 				lUvecU_DS_je = False
 				For jj = 0 To ds.Tables(0).Rows.Count - 1
-					If DT.Rows(ii).Item("PLU") = NullToNula(ds.Tables(0).Rows(jj).Item("ART_POS_PLUKASE")) Then
+					If DT.Rows(ii).Item("SKC_SIFRA") = ds.Tables(0).Rows(jj).Item("RMS_SIFRA") Then
 						lUvecU_DS_je = True
 						Exit For
 					End If
