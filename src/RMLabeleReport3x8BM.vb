@@ -111,7 +111,7 @@ Public Class RMLabeleReport3x8BM
             For I = 0 To DT.Rows.Count - 1
                 Php = False
                 For J = 0 To dsPomocna.Tables(0).Rows.Count - 1
-                    If DT.Rows(I)("PLU") = NullToNula(dsPomocna.Tables(0).Rows(J)("ART_POS_PLUKASE")) Then
+                    If DT.Rows(I)("SKC_SIFRA") = dsPomocna.Tables(0).Rows(J)("RMS_SIFRA") Then
                         Php = True
                         Exit For
                     End If
