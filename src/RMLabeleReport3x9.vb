@@ -121,9 +121,9 @@ Public Class RMLabeleReport3x9
             For i = 0 To DT.Rows.Count - 1
                 ima = False
                 For j = 0 To ds.Tables(0).Rows.Count - 1
-                    ' A DT row whose PLU matches no fetched row is rebuilt from the price cache.
+                    ' A DT row whose code matches no fetched row is rebuilt from the price cache.
                     ' If the cache has no entry for that item, it gets no label.
-                    If DT.Rows(i)("PLU") = NullToNula(ds.Tables(0).Rows(j)("ART_POS_PLUKASE")) Then ima = True : Exit For
+                    If DT.Rows(i)("SKC_SIFRA") = ds.Tables(0).Rows(j)("RMS_SIFRA") Then ima = True : Exit For
                 Next
 
                 If ima = False Then
