@@ -409,8 +409,8 @@ Public Class RMLabeleReport3x8Bar
             For Z = 0 To DT.Rows.Count - 1
                 Nasao = False
                 For RED = 0 To NS.Tables(0).Rows.Count - 1
-                    ' A null ART_POS_PLUKASE counts as zero here.
-                    If DT.Rows(Z).Item("PLU") = ModPomocneFunkcije.NullToNula(NS.Tables(0).Rows(RED).Item("ART_POS_PLUKASE")) Then
+                    ' Items are matched on their code, as in the price cache and the copying below.
+                    If DT.Rows(Z).Item("SKC_SIFRA") = NS.Tables(0).Rows(RED).Item("RMS_SIFRA") Then
                         Nasao = True
                         Exit For
                     End If
@@ -425,11 +425,11 @@ Public Class RMLabeleReport3x8Bar
                         RowSifU.Item("RMZ_DOK") = " "
                         RowSifU.Item("ART_NAZIV") = RowSif.Item("ART_NAZIV")
                         RowSifU.Item("RMZ_TKM") = " "
-                        RowSifU.Item("RMS_UNESENIBARKOD") = " "
+                        RowSifU.Item("RMS_UNESENIBARKOD") = ""
                         RowSifU.Item("ART_PAKOVANJE") = 1
                         RowSifU.Item("ART_JM") = RowSif.Item("ART_JM")
-                        RowSifU.Item("RMS_VPC") = RowSif.Item("SKC_CIJENABEZ")
-                        RowSifU.Item("RMS_MPC") = RowSif.Item("SKC_CIJENASA")
+                        RowSifU.Item("RMS_VPC") = If(VS <> 2 AndAlso KaoMPC = False, RowSif.Item("SKC_CIJENASA"), RowSif.Item("SKC_CIJENABEZ"))
+                        RowSifU.Item("RMS_MPC") = If(VS <> 2 AndAlso KaoMPC = False, RowSif.Item("SKC_CIJENABEZ"), RowSif.Item("SKC_CIJENASA"))
                         NS.Tables(0).Rows.Add(RowSifU)
                     End If
                 End If
