@@ -101,12 +101,12 @@ Public Class RMLabeleReport3x8MX
       For t = 0 To DT.Rows.Count - 1
         RowNotExists = False
         For x = 0 To d.Tables(0).Rows.Count - 1
-          If DT.Rows(t)("PLU") = NullToNula(d.Tables(0).Rows(x)("ART_POS_PLUKASE")) Then
+          If DT.Rows(t)("SKC_SIFRA") = d.Tables(0).Rows(x)("RMS_SIFRA") Then
             RowNotExists = True
             Exit For
           End If
         Next
-        ' RowNotExists is True when the PLU was found, so only DT rows missing from the service
+        ' RowNotExists is True when the code was found, so only DT rows missing from the service
         ' result are added. They are added from the price cache keyed on Sklad and SKC_SIFRA, and
         ' rows not in the cache are dropped.
         If Not RowNotExists Then
@@ -119,7 +119,7 @@ Public Class RMLabeleReport3x8MX
             newRow("RMZ_DOK") = " "
             newRow("ART_NAZIV") = foundRow("ART_NAZIV")
             newRow("RMZ_TKM") = " "
-            newRow("RMS_UNESENIBARKOD") = " "
+            newRow("RMS_UNESENIBARKOD") = ""
             newRow("ART_PAKOVANJE") = 1
             newRow("ART_JM") = foundRow("ART_JM")
             newRow("RMS_VPC") = If(VS <> 2 AndAlso KaoMPC = False, foundRow("SKC_CIJENASA"), foundRow("SKC_CIJENABEZ"))
