@@ -103,7 +103,7 @@ Public Class RMLabeleReport3x8EA
             For i As Integer = 0 To DT.Rows.Count - 1
                 JeLiArtViseNiv = False
                 For j As Integer = 0 To Ds1.Tables(0).Rows.Count - 1
-                    If DT.Rows(i).Item("PLU") = NullToNula(Ds1.Tables(0).Rows(j).Item("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i).Item("SKC_SIFRA") = Ds1.Tables(0).Rows(j).Item("RMS_SIFRA") Then
                         JeLiArtViseNiv = True
                         Exit For
                     End If
