@@ -96,9 +96,9 @@ Public Class RMLabeleReport3x8DC2
         End Select
 
 
-        ' Items in DT with no matching PLU in the service result are built from the cached
-        ' warehouse prices. They are added after the swap, so they are not swapped. Items missing
-        ' from the cache get no label.
+        ' Items in DT with no matching code in the service result are built from the cached
+        ' warehouse prices, with their prices swapped as above. Items missing from the cache get
+        ' no label.
         If Not DT Is Nothing Then
             Dim RedPostoji As Boolean = False
             Dim Row As DataRow
@@ -106,7 +106,7 @@ Public Class RMLabeleReport3x8DC2
             For i = 0 To DT.Rows.Count - 1
                 RedPostoji = False
                 For o = 0 To ds.Tables(0).Rows.Count - 1
-                    If DT.Rows(i).Item("PLU") = NullToNula(ds.Tables(0).Rows(o).Item("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i).Item("SKC_SIFRA") = ds.Tables(0).Rows(o).Item("RMS_SIFRA") Then
                         RedPostoji = True
                         Exit For
                     End If
@@ -123,11 +123,11 @@ Public Class RMLabeleReport3x8DC2
                         Row.Item("RMZ_DOK") = " " 'ulaz prazan
                         Row.Item("ART_NAZIV") = RowSkladCijene.Item("ART_NAZIV") 'dobijemo s web servisa , nismo spojili na robnu tablicu
                         Row.Item("RMZ_TKM") = " " 'isprazniti
-                        Row.Item("RMS_UNESENIBARKOD") = " "
+                        Row.Item("RMS_UNESENIBARKOD") = ""
                         Row.Item("ART_PAKOVANJE") = 1
                         Row.Item("ART_JM") = RowSkladCijene.Item("ART_JM")
-                        Row.Item("RMS_VPC") = RowSkladCijene.Item("SKC_CIJENABEZ") ' MPC
-                        Row.Item("RMS_MPC") = RowSkladCijene.Item("SKC_CIJENASA") ' MPC s PDV OM
+                        Row.Item("RMS_VPC") = If(VS <> 2 AndAlso KaoMPC = False, RowSkladCijene.Item("SKC_CIJENASA"), RowSkladCijene.Item("SKC_CIJENABEZ")) ' MPC
+                        Row.Item("RMS_MPC") = If(VS <> 2 AndAlso KaoMPC = False, RowSkladCijene.Item("SKC_CIJENABEZ"), RowSkladCijene.Item("SKC_CIJENASA")) ' MPC s PDV OM
                         ds.Tables(0).Rows.Add(Row)
                     End If
                 End If
@@ -253,7 +253,7 @@ Public Class RMLabeleReport3x8DC2
                         ' "05".
                         nule = nule.PadLeft(2, CType("0", Char))
                     Else
-                        nule = nule.PadLeft(gZ, CType("0", Char))
+                        nule = nule.PadLeft(fd.ToString.Length - 1, CType("0", Char))
                     End If
                 End If
                 ds.Tables(0).Rows(i).Item("UV_ZIP") = nule
@@ -275,7 +275,7 @@ Public Class RMLabeleReport3x8DC2
                 If VS = 2 Then
                     nule = nule.PadLeft(2, CType("0", Char))
                 Else
-                    nule = nule.PadLeft(gZ, CType("0", Char))
+                    nule = nule.PadLeft(fd.ToString.Length - 1, CType("0", Char))
                 End If
             Else
                 nule = fd.ToString.Substring(1)
