@@ -82,7 +82,7 @@ Public Class RMLabeleReport3x8S
                 End If
         End Select
 
-        ' Items in DT whose PLU is missing from the service result are added from the price cache,
+        ' Items in DT whose code is missing from the service result are added from the price cache,
         ' keyed by warehouse and code. Items missing from the cache are skipped.
         If Not DT Is Nothing Then
             Dim bPostoji As Boolean = False
@@ -91,7 +91,7 @@ Public Class RMLabeleReport3x8S
             For i As Integer = 0 To DT.Rows.Count - 1
                 bPostoji = False
                 For j As Integer = 0 To ds1.Tables(0).Rows.Count - 1
-                    If DT.Rows(i).Item("PLU") = NullToNula(ds1.Tables(0).Rows(j).Item("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i).Item("SKC_SIFRA") = ds1.Tables(0).Rows(j).Item("RMS_SIFRA") Then
                         bPostoji = True
                         Exit For
                     End If
