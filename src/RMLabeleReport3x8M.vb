@@ -95,16 +95,16 @@ Public Class RMLabeleReport3x8M
                 End If
         End Select
 
-        ' DT items whose PLU is not among the returned rows are added from the price cache, keyed
+        ' DT items whose code is not among the returned rows are added from the price cache, keyed
         ' by (Sklad, SKC_SIFRA) in that order. Items missing from the cache get no label. These
-        ' rows are added after the swap, so they always print SKC_CIJENASA.
+        ' rows are added after the swap, so their prices are swapped as they are added.
         If DT IsNot Nothing Then
             Dim nadjeno As Boolean = False
             Dim parametri(1) As Object
             For x As Integer = 0 To DT.Rows.Count - 1
                 nadjeno = False
                 For i As Integer = 0 To dsIzvjestaji.Tables(0).Rows.Count - 1
-                    If DT.Rows(x).Item("PLU") = NullToNula(dsIzvjestaji.Tables(0).Rows(i).Item("ART_POS_PLUKASE")) Then
+                    If DT.Rows(x).Item("SKC_SIFRA") = dsIzvjestaji.Tables(0).Rows(i).Item("RMS_SIFRA") Then
                         nadjeno = True
                         Exit For
                     End If
@@ -122,8 +122,8 @@ Public Class RMLabeleReport3x8M
                         raus.Item("RMS_UNESENIBARKOD") = ""
                         raus.Item("ART_PAKOVANJE") = 1
                         raus.Item("ART_JM") = Skc_cije.Item("ART_JM")
-                        raus.Item("RMS_VPC") = Skc_cije.Item("SKC_CIJENABEZ")
-                        raus.Item("RMS_MPC") = Skc_cije.Item("SKC_CIJENASA")
+                        raus.Item("RMS_VPC") = If(VS <> 2 AndAlso KaoMPC = False, Skc_cije.Item("SKC_CIJENASA"), Skc_cije.Item("SKC_CIJENABEZ"))
+                        raus.Item("RMS_MPC") = If(VS <> 2 AndAlso KaoMPC = False, Skc_cije.Item("SKC_CIJENABEZ"), Skc_cije.Item("SKC_CIJENASA"))
                         dsIzvjestaji.Tables(0).Rows.Add(raus)
                     End If
                 End If
