@@ -87,7 +87,7 @@ Public Class RMLabeleReport3x8K
         End Select
         'Ako se radi o labelama pocetnog stanja onda provjeri da li i koje sifre se trebaju dodat
         If Not DT Is Nothing Then
-            ' True means the PLU was found among the returned rows; only unmatched items are added
+            ' True means the code was found among the returned rows; only unmatched items are added
             ' below.
             Dim bLabelaNePostoji As Boolean = False
             Dim valne(1) As Object
@@ -95,8 +95,8 @@ Public Class RMLabeleReport3x8K
                 bLabelaNePostoji = False
                 'Postoji li labela ta sifra da se prikaze
                 For r = 0 To ds1.Tables(0).Rows.Count - 1
-                    ' A null PLU compares as zero.
-                    If DT.Rows(i)("PLU") = NullToNula(ds1.Tables(0).Rows(r)("ART_POS_PLUKASE")) Then
+                    ' Items are matched on their code, as in the price cache and the copying below.
+                    If DT.Rows(i)("SKC_SIFRA") = ds1.Tables(0).Rows(r)("RMS_SIFRA") Then
                         bLabelaNePostoji = True
                         Exit For
                     End If
@@ -115,11 +115,11 @@ Public Class RMLabeleReport3x8K
                         row("RMZ_DOK") = " "
                         row("ART_NAZIV") = rw("ART_NAZIV")
                         row("RMZ_TKM") = " "
-                        row("RMS_UNESENIBARKOD") = " "
+                        row("RMS_UNESENIBARKOD") = ""
                         row("ART_PAKOVANJE") = 1
                         row("ART_JM") = rw("ART_JM")
-                        row("RMS_VPC") = rw("SKC_CIJENABEZ")
-                        row("RMS_MPC") = rw("SKC_CIJENASA")
+                        row("RMS_VPC") = If(VS <> 2 AndAlso KaoMPC = False, rw("SKC_CIJENASA"), rw("SKC_CIJENABEZ"))
+                        row("RMS_MPC") = If(VS <> 2 AndAlso KaoMPC = False, rw("SKC_CIJENABEZ"), rw("SKC_CIJENASA"))
                         ds1.Tables(0).Rows.Add(row)
                     End If
                 End If
