@@ -90,7 +90,7 @@ Public Class RMLabeleReport3x8F
             For i As Integer = 0 To DT.Rows.Count - 1
                 pomValue = False
                 For j As Integer = 0 To myDS.Tables(0).Rows.Count - 1
-                    If DT.Rows(i).Item("PLU") = NullToNula(myDS.Tables(0).Rows(j).Item("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i).Item("SKC_SIFRA") = myDS.Tables(0).Rows(j).Item("RMS_SIFRA") Then
                         pomValue = True
                         Exit For
                     End If
@@ -112,8 +112,8 @@ Public Class RMLabeleReport3x8F
                         ovaj.Item("RMS_UNESENIBARKOD") = " "
                         ovaj.Item("ART_PAKOVANJE") = 1
                         ovaj.Item("ART_JM") = drSK_Cijena.Item("ART_JM")
-                        ovaj.Item("RMS_VPC") = drSK_Cijena.Item("SKC_CIJENABEZ")
-                        ovaj.Item("RMS_MPC") = drSK_Cijena.Item("SKC_CIJENASA")
+                        ovaj.Item("RMS_VPC") = If(VS <> 2 AndAlso KaoMPC = False, drSK_Cijena.Item("SKC_CIJENASA"), drSK_Cijena.Item("SKC_CIJENABEZ"))
+                        ovaj.Item("RMS_MPC") = If(VS <> 2 AndAlso KaoMPC = False, drSK_Cijena.Item("SKC_CIJENABEZ"), drSK_Cijena.Item("SKC_CIJENASA"))
                         myDS.Tables(0).Rows.Add(ovaj)
                     End If
                 End If
