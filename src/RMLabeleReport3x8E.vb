@@ -112,8 +112,8 @@ Public Class RMLabeleReport3x8E
             For i = 0 To DT.Rows.Count - 1
                 NadjenaPos = False
                 For j = 0 To ds.Tables(0).Rows.Count - 1
-                    ' A null PLU in the result is compared as zero.
-                    If DT.Rows(i).Item("PLU") = NullToNula(ds.Tables(0).Rows(j).Item("ART_POS_PLUKASE")) Then
+                    ' Items are matched on their code, as in the price cache and the copying below.
+                    If DT.Rows(i).Item("SKC_SIFRA") = ds.Tables(0).Rows(j).Item("RMS_SIFRA") Then
                         NadjenaPos = True
                         Exit For
                     End If
