@@ -115,13 +115,13 @@ Public Class RMLabeleReport3x8TEIK
             Dim r2 As DataRow
             Dim uslovi(1) As Object
 
-            ' Items in DT whose PLU is missing from the service result are added from the price
+            ' Items in DT whose code is missing from the service result are added from the price
             ' cache, keyed by Sklad and item code. Items not found in the cache are skipped
             ' without notice.
             For i = 0 To DT.Rows.Count - 1
                 fNadjen = False
                 For j = 0 To ds.Tables(0).Rows.Count - 1
-                    If DT.Rows(i)("PLU") = NullToNula(ds.Tables(0).Rows(j)("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i)("SKC_SIFRA") = ds.Tables(0).Rows(j)("RMS_SIFRA") Then
                         fNadjen = True
                         Exit For
                     End If
@@ -136,11 +136,11 @@ Public Class RMLabeleReport3x8TEIK
                         r1("RMZ_DOK") = " "
                         r1("ART_NAZIV") = r2("ART_NAZIV")
                         r1("RMZ_TKM") = " "
-                        r1("RMS_UNESENIBARKOD") = " "
+                        r1("RMS_UNESENIBARKOD") = ""
                         r1("ART_PAKOVANJE") = 1
                         r1("ART_JM") = r2("ART_JM")
-                        r1("RMS_VPC") = r2("SKC_CIJENABEZ")
-                        r1("RMS_MPC") = r2("SKC_CIJENASA")
+                        r1("RMS_VPC") = If(VS <> 2 AndAlso KaoMPC = False, r2("SKC_CIJENASA"), r2("SKC_CIJENABEZ"))
+                        r1("RMS_MPC") = If(VS <> 2 AndAlso KaoMPC = False, r2("SKC_CIJENABEZ"), r2("SKC_CIJENASA"))
                         ds.Tables(0).Rows.Add(r1)
                     End If
                 End If
