@@ -95,7 +95,7 @@ Public Class RMLabeleReport3x8DC
             ds.Tables(0).Rows(i)("RMS_SERBR") = Microsoft.VisualBasic.Year(ds.Tables(0).Rows(i)("RMZ_DATDOK"))
         Next
 
-        ' Chosen items the service did not return, matched by PLU, are built from the price cache
+        ' Chosen items the service did not return, matched by code, are built from the price cache
         ' keyed by (Sklad, SKC_SIFRA). Items missing from the cache get no label.
         If DT IsNot Nothing Then
             Dim isDodati As Boolean = False
@@ -103,7 +103,7 @@ Public Class RMLabeleReport3x8DC
             For i = 0 To DT.Rows.Count - 1
                 isDodati = False
                 For j = 0 To ds.Tables(0).Rows.Count - 1
-                    If DT.Rows(i)("PLU") = NullToNula(ds.Tables(0).Rows(j)("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i)("SKC_SIFRA") = ds.Tables(0).Rows(j)("RMS_SIFRA") Then
                         isDodati = True
                         Exit For
                     End If
