@@ -132,11 +132,11 @@ Public Class RMLabeleReport3x8EUR2
                         drNewRow("RMZ_DOK") = " "
                         drNewRow("ART_NAZIV") = drCijena("ART_NAZIV")
                         drNewRow("RMZ_TKM") = " "
-                        drNewRow("RMS_UNESENIBARKOD") = " "
+                        drNewRow("RMS_UNESENIBARKOD") = ""
                         drNewRow("ART_PAKOVANJE") = 1
                         drNewRow("ART_JM") = drCijena("ART_JM")
-                        drNewRow("RMS_VPC") = drCijena("SKC_CIJENABEZ")
-                        drNewRow("RMS_MPC") = drCijena("SKC_CIJENASA")
+                        drNewRow("RMS_VPC") = If(VS <> 2 AndAlso KaoMPC = False, drCijena("SKC_CIJENASA"), drCijena("SKC_CIJENABEZ"))
+                        drNewRow("RMS_MPC") = If(VS <> 2 AndAlso KaoMPC = False, drCijena("SKC_CIJENABEZ"), drCijena("SKC_CIJENASA"))
                         dsIzvjestaji.Tables(0).Rows.Add(drNewRow)
                     End If
                 End If
