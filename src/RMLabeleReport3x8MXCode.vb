@@ -118,7 +118,7 @@ Public Class RMLabeleReport3x8MXCode
         'Ako je prosledjena priprema
         If Not DT Is Nothing Then
 
-            ' Articles in the prepared list whose PLU is not in the service result are added from
+            ' Articles in the prepared list whose code is not in the service result are added from
             ' the price cache, keyed by (Sklad, SKC_SIFRA). Articles with no cache entry get no
             ' label.
             Dim Found As Boolean = False
@@ -127,7 +127,7 @@ Public Class RMLabeleReport3x8MXCode
                 For d = 0 To .Rows.Count - 1
                     Found = False
                     For i = 0 To DS.Tables(0).Rows.Count - 1
-                        If .Rows(d)("PLU") = NullToNula(DS.Tables(0).Rows(i)("ART_POS_PLUKASE")) Then
+                        If .Rows(d)("SKC_SIFRA") = DS.Tables(0).Rows(i)("RMS_SIFRA") Then
                             Found = True
                             Exit For
                         End If
@@ -144,11 +144,11 @@ Public Class RMLabeleReport3x8MXCode
                             DR3("RMZ_DOK") = " "
                             DR3("ART_NAZIV") = dr("ART_NAZIV")
                             DR3("RMZ_TKM") = " "
-                            DR3("RMS_UNESENIBARKOD") = " "
+                            DR3("RMS_UNESENIBARKOD") = ""
                             DR3("ART_PAKOVANJE") = 1
                             DR3("ART_JM") = dr("ART_JM")
-                            DR3("RMS_VPC") = dr("SKC_CIJENABEZ")
-                            DR3("RMS_MPC") = dr("SKC_CIJENASA")
+                            DR3("RMS_VPC") = If(VS <> 2 AndAlso KaoMPC = False, dr("SKC_CIJENASA"), dr("SKC_CIJENABEZ"))
+                            DR3("RMS_MPC") = If(VS <> 2 AndAlso KaoMPC = False, dr("SKC_CIJENABEZ"), dr("SKC_CIJENASA"))
                             DS.Tables(0).Rows.Add(DR3)
                         End If
                     End If
