@@ -133,7 +133,7 @@ Public Class RMLabeleReport3x8P2
         End Select
 
 
-        ' DT rows whose PLU is missing from the service result are added from the cached price
+        ' DT rows whose code is missing from the service result are added from the cached price
         ' list, keyed by (Sklad, SKC_SIFRA). Rows not found in the cache are skipped.
         If DT IsNot Nothing Then
 
@@ -145,7 +145,7 @@ Public Class RMLabeleReport3x8P2
             For i = 0 To DT.Rows.Count - 1
                 fnd = False
                 For j = 0 To DSIzvj.Tables(0).Rows.Count - 1
-                    If DT.Rows(i)("PLU") = NullToNula(DSIzvj.Tables(0).Rows(j)("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i)("SKC_SIFRA") = DSIzvj.Tables(0).Rows(j)("RMS_SIFRA") Then
                         fnd = True
                         Exit For
                     End If
