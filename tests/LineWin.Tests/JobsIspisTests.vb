@@ -370,4 +370,28 @@ Public Class JobsIspisTests
         Assert.Equal(1, a.Pages.Count)
     End Sub
 
+    ' The 3x8EUR2 labels of a list (RMLabeleUpitnaForm with a list) of A1 and A3, neither with a till PLU: A1 comes from the
+    ' service, A3 (no price kept on the server) from the program's price cache; each gets its own label, A3's not taken for
+    ' A1's because both PLUs are empty.
+    <Fact>
+    Public Sub ListLabelsOfArticlesWithoutAPluEachGetTheirLabel()
+        Pokreni(JobsAlatiTests.Podaci())
+        JobsAlatiTests.Sifre()
+        Assert.True(SacekajDok(Function() classCjenovnik.cacheSkladCijene IsNot Nothing AndAlso classCjenovnik.cacheSkladCijene.Rows.Find(New Object() {1, "A1"}) IsNot Nothing))
+        Dim c = classCjenovnik.cacheSkladCijene.NewRow()
+        c("SKC_SKLADISTE") = 1 : c("SKC_SIFRA") = "A3" : c("SKC_CIJENABEZ") = 20 : c("SKC_CIJENASA") = 23.4 : c("ART_NAZIV") = "Kutija" : c("ART_JM") = "kom"
+        classCjenovnik.cacheSkladCijene.Rows.Add(c)
+        Try
+            Dim dt As New DataTable
+            dt.Columns.Add("SKC_SIFRA") : dt.Columns.Add("PLU", GetType(Integer)) : dt.Columns.Add("KOL", GetType(Integer))
+            dt.Rows.Add("A1", 0, 1) : dt.Rows.Add("A3", 0, 1)
+            Dim r As New RMLabeleReport3x8EUR2(0, 1, "", False, False, dt, 1S)
+            Dim t = r.RmIzvjestaji1.Tables("RobnoTablica")
+            Assert.Single(t.Select("RMS_SIFRA = 'A1'"))
+            Assert.Equal("Kutija", CStr(t.Select("RMS_SIFRA = 'A3'").Single()("ART_NAZIV")))
+        Finally
+            classCjenovnik.cacheSkladCijene.Rows.Remove(c)
+        End Try
+    End Sub
+
 End Class
