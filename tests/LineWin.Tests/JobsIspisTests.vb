@@ -394,4 +394,19 @@ Public Class JobsIspisTests
         End Try
     End Sub
 
+    ' The 3x8P2 labels (RMLabeleUpitnaForm's layout 53, filled down then across) of 24 copies of A1 fill one A4 sheet of
+    ' 3 x 8: eight rows of the detail band fit between the 20-unit top and bottom margins.
+    <Fact>
+    Public Sub TwentyFourLabelsOf3x8P2FillOneSheet()
+        Pokreni(JobsAlatiTests.Podaci())
+        JobsAlatiTests.Sifre()
+        Dim dt As New DataTable
+        dt.Columns.Add("SKC_SIFRA") : dt.Columns.Add("PLU", GetType(Integer)) : dt.Columns.Add("KOL", GetType(Integer))
+        dt.Rows.Add("A1", 1, 24)
+        Dim r As New RMLabeleReport3x8P2(0, 1, "", True, False, dt, 1S)
+        Assert.Equal(24, r.RmIzvjestaji1.Tables("RobnoTablica").Rows.Count)
+        r.CreateDocument()
+        Assert.Equal(1, r.Pages.Count)
+    End Sub
+
 End Class
