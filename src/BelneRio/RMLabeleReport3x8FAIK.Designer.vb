@@ -49,7 +49,7 @@ Partial Class RMLabeleReport3x8FAIK
         'Detail
         '
         Me.Detail.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrLabel16, Me.lblDrzava, Me.XrLabel4, Me.XrLabel15, Me.XrLabel14, Me.XrLabel11, Me.XrLabel10, Me.XrLabel9, Me.XrLabel8, Me.XrLabel7, Me.XrLabel6, Me.lblMojaFirma2, Me.lblMojaFirma, Me.lblTKM, Me.XrLabel3, Me.XrLabel1, Me.lblKM, Me.lblJM, Me.fldMPC})
-        Me.Detail.HeightF = 141.4167!
+        Me.Detail.HeightF = 141.125!
         Me.Detail.MultiColumn.ColumnSpacing = 10.0!
         Me.Detail.MultiColumn.ColumnWidth = 252.0!
         Me.Detail.MultiColumn.Layout = DevExpress.XtraPrinting.ColumnLayout.AcrossThenDown
