@@ -41,7 +41,7 @@ Partial Class RMLabeleReport3x8M
         'Detail
         '
         Me.Detail.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.fldProizv, Me.lblTKM, Me.XrLabel2, Me.XrLabel3, Me.XrLabel1, Me.XrLabel4, Me.XrLabel5, Me.lblKM, Me.fldPakovanje, Me.lblJM, Me.fldGrupa, Me.fldMPC})
-        Me.Detail.HeightF = 137.0!
+        Me.Detail.HeightF = 135.625!
         Me.Detail.MultiColumn.ColumnSpacing = 4.0!
         Me.Detail.MultiColumn.ColumnWidth = 242.0!
         Me.Detail.MultiColumn.Layout = DevExpress.XtraPrinting.ColumnLayout.DownThenAcross
