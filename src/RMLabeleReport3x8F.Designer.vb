@@ -44,7 +44,7 @@ Partial Class RMLabeleReport3x8F
         'Detail
         '
         Me.Detail.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.lblFirma, Me.XrLabel5, Me.XrLabel4, Me.XrPanel1})
-        Me.Detail.HeightF = 272.0!
+        Me.Detail.HeightF = 271.25!
         Me.Detail.MultiColumn.ColumnSpacing = 4.0!
         Me.Detail.MultiColumn.ColumnWidth = 242.0!
         Me.Detail.MultiColumn.Layout = DevExpress.XtraPrinting.ColumnLayout.AcrossThenDown
