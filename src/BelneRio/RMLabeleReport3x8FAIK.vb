@@ -11,8 +11,9 @@ Public Class RMLabeleReport3x8FAIK
         Dim rFinal As New DataSet("Izvjestaji1")
 
         If DT Is Nothing Then
+            Dim client As LineWin.CloudRMServisi.CloudRMServisiClient = Nothing
             Try
-                Dim client = New LineWin.CloudRMServisi.CloudRMServisiClient
+                client = New LineWin.CloudRMServisi.CloudRMServisiClient
                 Dim serverError As String = String.Empty
 
                 client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
@@ -32,7 +33,9 @@ Public Class RMLabeleReport3x8FAIK
                     Exit Sub
                 End If
             Catch ex As Exception
+                If client IsNot Nothing Then client.Abort()
                 GlobalServiceMessage("RMLabeleReport", ex.ToString)
+                Exit Sub
             End Try
         Else
 
@@ -61,7 +64,9 @@ Public Class RMLabeleReport3x8FAIK
                     Exit Sub
                 End If
             Catch ex As Exception
+                client.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
 
             If PozivIzPomDok Then
@@ -99,8 +104,8 @@ Public Class RMLabeleReport3x8FAIK
             For i = 0 To DT.Rows.Count - 1
                 imaLI = False
                 For j = 0 To rFinal.Tables(0).Rows.Count - 1
-                    ' Items from DT are matched by PLU. A null PLU in the result counts as 0.
-                    If DT.Rows(i)("PLU") = NullToNula(rFinal.Tables(0).Rows(j)("ART_POS_PLUKASE")) Then
+                    ' Items are matched on their code, as in the price cache and the copying below.
+                    If DT.Rows(i)("SKC_SIFRA") = rFinal.Tables(0).Rows(j)("RMS_SIFRA") Then
                         imaLI = True
                         Exit For
                     End If
@@ -117,7 +122,7 @@ Public Class RMLabeleReport3x8FAIK
                         dr("RMZ_DOK") = " "
                         dr("ART_NAZIV") = cjen("ART_NAZIV")
                         dr("RMZ_TKM") = " "
-                        dr("RMS_UNESENIBARKOD") = " "
+                        dr("RMS_UNESENIBARKOD") = ""
                         dr("ART_PAKOVANJE") = 1
 
                         dr("ART_JM") = cjen("ART_JM")
