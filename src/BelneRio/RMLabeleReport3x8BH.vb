@@ -99,7 +99,7 @@ Public Class RMLabeleReport3x8BH
         End Select
 
 
-        ' A DT row whose PLU matches no ART_POS_PLUKASE gets a new row built from the price cache
+        ' A DT row whose code matches no RMS_SIFRA gets a new row built from the price cache
         ' for Sklad. Codes not found in the cache get no label.
         If DT IsNot Nothing Then
             Dim DosloDoIzjednacavanja As Boolean = False
@@ -109,7 +109,7 @@ Public Class RMLabeleReport3x8BH
             For r = 0 To DT.Rows.Count - 1
                 DosloDoIzjednacavanja = False
                 For i = 0 To ds.Tables(0).Rows.Count - 1
-                    If DT.Rows(r)("PLU") = NullToNula(ds.Tables(0).Rows(i)("ART_POS_PLUKASE")) Then
+                    If DT.Rows(r)("SKC_SIFRA") = ds.Tables(0).Rows(i)("RMS_SIFRA") Then
                         DosloDoIzjednacavanja = True
                         Exit For
                     End If
@@ -125,7 +125,7 @@ Public Class RMLabeleReport3x8BH
                         Row("RMZ_DOK") = " "
                         Row("ART_NAZIV") = redNasao("ART_NAZIV")
                         Row("RMZ_TKM") = " "
-                        Row("RMS_UNESENIBARKOD") = " "
+                        Row("RMS_UNESENIBARKOD") = ""
                         Row("ART_PAKOVANJE") = 1
                         Row("ART_JM") = redNasao("ART_JM")
                         Row("RMS_VPC") = If(VS <> 2 AndAlso Not KaoMPC, redNasao("SKC_CIJENASA"), redNasao("SKC_CIJENABEZ"))
