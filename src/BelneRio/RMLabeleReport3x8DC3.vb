@@ -167,9 +167,9 @@ Optional PopustPos As Decimal = 0)
             For x = 0 To DT.Rows.Count - 1
                 pronadjen = False
                 For xx = 0 To dsLabele.Tables(0).Rows.Count - 1
-                    ' A DT item counts as found when its PLU equals the row's ART_POS_PLUKASE,
-                    ' with null taken as zero.
-                    If (DT.Rows(x).Item("PLU") = NullToNula(dsLabele.Tables(0).Rows(xx).Item("ART_POS_PLUKASE"))) Then
+                    ' A DT item counts as found when its code equals the row's RMS_SIFRA, as in the
+                    ' price cache and the copying below.
+                    If (DT.Rows(x).Item("SKC_SIFRA") = dsLabele.Tables(0).Rows(xx).Item("RMS_SIFRA")) Then
                         pronadjen = True
                         Exit For
                     End If
@@ -195,7 +195,7 @@ Optional PopustPos As Decimal = 0)
                         NR.Item("RMZ_DOK") = " "
                         NR.Item("ART_NAZIV") = dr.Item("ART_NAZIV")
                         NR.Item("RMZ_TKM") = " "
-                        NR.Item("RMS_UNESENIBARKOD") = " "
+                        NR.Item("RMS_UNESENIBARKOD") = ""
                         NR.Item("ART_PAKOVANJE") = 1
                         NR.Item("ART_JM") = dr.Item("ART_JM")
                         NR.Item("RMS_VPC") = If(PopustPos = 0, dr.Item("SKC_CIJENASA"), FMDec(dr.Item("SKC_CIJENASA") * (1 - PopustPos / 100), 2))
