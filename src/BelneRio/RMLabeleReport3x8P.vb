@@ -144,9 +144,9 @@ Public Class RMLabeleReport3x8P
             For i = 0 To DT.Rows.Count - 1
                 Nasao = False
                 For j = 0 To ds.Tables(0).Rows.Count - 1
-                    ' DT rows whose PLU matches no returned row are added from the warehouse price
+                    ' DT rows whose code matches no returned row are added from the warehouse price
                     ' list.
-                    If DT.Rows(i)("PLU") = NullToNula(ds.Tables(0).Rows(j)("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i)("SKC_SIFRA") = ds.Tables(0).Rows(j)("RMS_SIFRA") Then
                         Nasao = True
                         Exit For
                     End If
