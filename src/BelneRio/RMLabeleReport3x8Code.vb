@@ -85,7 +85,7 @@ Public Class RMLabeleReport3x8Code
             fldMPC.DataBindings(0).FormatString = "{0:n" & gZ & "}"
 
         End If
-        ' Items from DT whose PLU the service did not return are filled from the cached price
+        ' Items from DT whose code the service did not return are filled from the cached price
         ' table, looked up by the key (Sklad, SKC_SIFRA) in that order.
         If DT IsNot Nothing Then
 
@@ -96,7 +96,7 @@ Public Class RMLabeleReport3x8Code
             For i = 0 To (DT.Rows.Count - 1)
                 pron = False
                 For j = 0 To (ds.Tables(0).Rows.Count - 1)
-                    If DT.Rows(i)("PLU") = NullToNula(ds.Tables(0).Rows(j)("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i)("SKC_SIFRA") = ds.Tables(0).Rows(j)("RMS_SIFRA") Then
                         pron = True
                         Exit For
                     End If
@@ -235,7 +235,7 @@ Public Class RMLabeleReport3x8Code
                 If VS = 2 Then
                     enovki = enovki.PadLeft(2, "0")
                 Else
-                    enovki = enovki.PadLeft(gZ, "0")
+                    enovki = enovki.PadLeft(deset.ToString.Length - 1, "0")
 
                 End If
             End If
