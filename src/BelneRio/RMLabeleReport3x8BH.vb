@@ -139,7 +139,7 @@ Public Class RMLabeleReport3x8BH
 
         ' One label per package: a row with entry plus exit quantity Q and packaging P gets Q / P
         ' labels, for example Q 40 and P 10 gives 4. The result is assigned to an Integer, so it
-        ' is rounded: Q 25 and P 10 gives 2.5, which prints 2 labels. A packaging of 0 is treated
+        ' is truncated: Q 25 and P 10 gives 2.5, which prints 2 labels. A packaging of 0 is treated
         ' as 1.
         If isPaketi Then
             ' The bound is read once when the loop starts, so copies appended by ImportRow are not
@@ -151,7 +151,7 @@ Public Class RMLabeleReport3x8BH
                         ds.Tables(0).Rows(r)("ART_PAKOVANJE") = 1
                     End If
                     zbroj = ds.Tables(0).Rows(r)("RMS_ULAZ") + ds.Tables(0).Rows(r)("RMS_IZLAZ")
-                    n = zbroj / ds.Tables(0).Rows(r)("ART_PAKOVANJE")
+                    n = CInt(Fix(zbroj / ds.Tables(0).Rows(r)("ART_PAKOVANJE")))
                     For ii = 2 To n
                         ds.Tables(0).ImportRow(ds.Tables(0).Rows(r))
                     Next
