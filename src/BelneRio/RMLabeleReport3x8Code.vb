@@ -138,9 +138,9 @@ Public Class RMLabeleReport3x8Code
 
                     ' Starts at 2 because the row itself is the first label. The upper bound is
                     ' evaluated once, so copies appended by ImportRow are not expanded again here.
-                    ' CInt rounds the quotient to nearest, e.g. 12/6 gives 2 labels and 10/4 gives
+                    ' The quotient is truncated, e.g. 12/6 gives 2 labels and 10/4 gives
                     ' 2.
-                    For k As Integer = 2 To CInt(CInt(ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ")) / ds.Tables(0).Rows(i)("ART_PAKOVANJE"))
+                    For k As Integer = 2 To CInt(Fix(CInt(ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ")) / ds.Tables(0).Rows(i)("ART_PAKOVANJE")))
                         ds.Tables(0).ImportRow(ds.Tables(0).Rows(i))
                     Next
                 End If
