@@ -227,9 +227,9 @@ Optional PopustPos As Decimal = 0)
                         dsLabele.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
                     End If
 
-                    ' CInt rounds half to even, so 10 / 4 = 2.5 gives 2 labels. A result below 2
+                    ' The quotient is truncated, so 10 / 4 = 2.5 gives 2 labels. A result below 2
                     ' leaves only the original row.
-                    For j As Integer = 2 To (CInt(CInt(dsLabele.Tables(0).Rows(i).Item("RMS_ULAZ") + dsLabele.Tables(0).Rows(i).Item("RMS_IZLAZ")) / dsLabele.Tables(0).Rows(i).Item("ART_PAKOVANJE")))
+                    For j As Integer = 2 To (CInt(Fix(CInt(dsLabele.Tables(0).Rows(i).Item("RMS_ULAZ") + dsLabele.Tables(0).Rows(i).Item("RMS_IZLAZ")) / dsLabele.Tables(0).Rows(i).Item("ART_PAKOVANJE"))))
                         dsLabele.Tables(0).ImportRow(dsLabele.Tables(0).Rows(i))
                     Next
 
