@@ -147,10 +147,10 @@ Public Class RMLabeleReport3x8FAIK
                     If rFinal.Tables(0).Rows(i)("ART_PAKOVANJE") = 0D Then
                         rFinal.Tables(0).Rows(i)("ART_PAKOVANJE") = 1 ' ZA SLUCAJ MOGUCE GRESKE ILI TO NIJE ULAZA ILI PRIJEMA !!!!!!!!!!  ZA SLUCAJ DIVIDE by ZERO
                     End If
-                    ' The quotient is a Double, and assigning it to an Integer rounds to even. For
+                    ' The quotient is a Double, and it is truncated to an Integer. For
                     ' example, 10 units in packs of 4 gives 2.5, which becomes 2 labels, and 14
-                    ' gives 3.5, which becomes 4. A result of 1 or less adds no copies.
-                    odd = CInt(rFinal.Tables(0).Rows(i)("RMS_ULAZ") + rFinal.Tables(0).Rows(i)("RMS_IZLAZ")) / rFinal.Tables(0).Rows(i)("ART_PAKOVANJE")
+                    ' gives 3.5, which becomes 3. A result of 1 or less adds no copies.
+                    odd = CInt(Fix(CInt(rFinal.Tables(0).Rows(i)("RMS_ULAZ") + rFinal.Tables(0).Rows(i)("RMS_IZLAZ")) / rFinal.Tables(0).Rows(i)("ART_PAKOVANJE")))
                     ' The loop starts at 2 because the original row already prints one label.
                     For j = 2 To odd
                         rFinal.Tables(0).ImportRow(rFinal.Tables(0).Rows(i))
