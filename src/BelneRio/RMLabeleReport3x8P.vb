@@ -183,7 +183,7 @@ Public Class RMLabeleReport3x8P
                     ' The loop starts at 2 because the row itself is the first label. For example,
                     ' 12 units with package 4 gives 3 labels, the row plus 2 copies. The upper
                     ' bound is read once, so appended copies are not expanded again here.
-                    For j = 2 To (CInt(CInt(ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ"))) / ds.Tables(0).Rows(i)("ART_PAKOVANJE"))
+                    For j = 2 To CInt(Fix(CInt(CInt(ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ"))) / ds.Tables(0).Rows(i)("ART_PAKOVANJE")))
                         ds.Tables(0).ImportRow(ds.Tables(0).Rows(i))
                     Next
                 End If
