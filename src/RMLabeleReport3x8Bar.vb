@@ -446,7 +446,7 @@ Public Class RMLabeleReport3x8Bar
                     If NS.Tables(0).Rows(Z).Item("ART_PAKOVANJE") = 0D Then NS.Tables(0).Rows(Z).Item("ART_PAKOVANJE") = 1
                     ' The row itself is the first label, so the loop starts at 2. For example, a
                     ' quantity of 12 with a package of 4 gives 3 labels, which is 2 copies added.
-                    For RED = 2 To CInt(NS.Tables(0).Rows(Z).Item("RMS_ULAZ") + NS.Tables(0).Rows(Z).Item("RMS_IZLAZ")) / NS.Tables(0).Rows(Z).Item("ART_PAKOVANJE")
+                    For RED = 2 To CInt(Fix(CInt(NS.Tables(0).Rows(Z).Item("RMS_ULAZ") + NS.Tables(0).Rows(Z).Item("RMS_IZLAZ")) / NS.Tables(0).Rows(Z).Item("ART_PAKOVANJE")))
                         ' The loop bound is read once, so copies appended here are not expanded
                         ' again in this loop. They are expanded again by the quantity step when
                         ' isKolicinske is also set.
