@@ -157,9 +157,9 @@ Public Class RMLabeleReport3x8E
                     ' The original row already counts as the first label, so the loop adds only
                     ' the rest. For example, 12 units in packs of 4 give 3 labels, which is 2
                     ' copies. The For bound is fixed on entry, so copies added at the end are not
-                    ' expanded again in this pass. CInt rounds halves to even, so 10 units in
+                    ' expanded again in this pass. A partial pack gets no label, so 10 units in
                     ' packs of 4 give 2 labels.
-                    For j = 2 To CInt(CInt(ds.Tables(0).Rows(i).Item("RMS_ULAZ") + ds.Tables(0).Rows(i).Item("RMS_IZLAZ")) / ds.Tables(0).Rows(i).Item("ART_PAKOVANJE"))
+                    For j = 2 To CInt(Fix(CInt(ds.Tables(0).Rows(i).Item("RMS_ULAZ") + ds.Tables(0).Rows(i).Item("RMS_IZLAZ")) / ds.Tables(0).Rows(i).Item("ART_PAKOVANJE")))
                         ds.Tables(0).ImportRow(ds.Tables(0).Rows(i))
                     Next
                 End If
