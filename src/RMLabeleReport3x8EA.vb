@@ -133,14 +133,14 @@ Public Class RMLabeleReport3x8EA
             Next i
         End If
 
-        ' Copies per row are (RMS_ULAZ + RMS_IZLAZ) / ART_PAKOVANJE, rounded by CInt, e.g. 24 in
+        ' Copies per row are (RMS_ULAZ + RMS_IZLAZ) / ART_PAKOVANJE, truncated, e.g. 24 in
         ' packs of 6 gives 4 labels. The loop bound is read once, so imported copies are not
         ' expanded again.
         If isPaketi Then
             For i As Integer = 0 To Ds1.Tables(0).Rows.Count - 1
                 If Ds1.Tables(0).Rows(i).Item("RMS_ULAZ") + Ds1.Tables(0).Rows(i).Item("RMS_IZLAZ") <> 0 Then
                     If Ds1.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0 Then Ds1.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
-                    Dim JedinicaPakovanja As Integer = CInt(CInt(Ds1.Tables(0).Rows(i).Item("RMS_ULAZ") + Ds1.Tables(0).Rows(i).Item("RMS_IZLAZ")) / (Ds1.Tables(0).Rows(i).Item("ART_PAKOVANJE")))
+                    Dim JedinicaPakovanja As Integer = CInt(Fix(CInt(Ds1.Tables(0).Rows(i).Item("RMS_ULAZ") + Ds1.Tables(0).Rows(i).Item("RMS_IZLAZ")) / (Ds1.Tables(0).Rows(i).Item("ART_PAKOVANJE"))))
                     For j As Integer = 2 To JedinicaPakovanja
                         Ds1.Tables(0).ImportRow(Ds1.Tables(0).Rows(i))
                     Next
