@@ -153,7 +153,7 @@ Public Class RMLabeleReport3x8EUR2
                     If dsIzvjestaji.Tables(0).Rows(idx).Item("ART_PAKOVANJE") = 0D Then dsIzvjestaji.Tables(0).Rows(idx).Item("ART_PAKOVANJE") = 1
                     ' The original row is the first label; quantity 12 in packages of 4 gives 12 /
                     ' 4 = 3 labels, two of them imported copies.
-                    For idx2 = 2 To CInt(dsIzvjestaji.Tables(0).Rows(idx).Item("RMS_ULAZ") + dsIzvjestaji.Tables(0).Rows(idx).Item("RMS_IZLAZ")) / (dsIzvjestaji.Tables(0).Rows(idx).Item("ART_PAKOVANJE"))
+                    For idx2 = 2 To CInt(Fix(CInt(dsIzvjestaji.Tables(0).Rows(idx).Item("RMS_ULAZ") + dsIzvjestaji.Tables(0).Rows(idx).Item("RMS_IZLAZ")) / (dsIzvjestaji.Tables(0).Rows(idx).Item("ART_PAKOVANJE"))))
                         dsIzvjestaji.Tables(0).ImportRow(dsIzvjestaji.Tables(0).Rows(idx))
                     Next
                 End If
