@@ -126,8 +126,8 @@ Public Class RMLabeleReport3x8F
                     If myDS.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0 Then myDS.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
                     ' The loop starts at 2 because the original row is already the first label.
                     ' For example, ULAZ 12 + IZLAZ 0 with PAKOVANJE 4 gives 3 labels, which is 2
-                    ' copies added. The quotient is rounded to an Integer.
-                    For j As Integer = 2 To CInt(myDS.Tables(0).Rows(i).Item("RMS_ULAZ") + myDS.Tables(0).Rows(i).Item("RMS_IZLAZ")) / myDS.Tables(0).Rows(i).Item("ART_PAKOVANJE")
+                    ' copies added. The quotient is truncated to an Integer.
+                    For j As Integer = 2 To CInt(Fix(CInt(myDS.Tables(0).Rows(i).Item("RMS_ULAZ") + myDS.Tables(0).Rows(i).Item("RMS_IZLAZ")) / myDS.Tables(0).Rows(i).Item("ART_PAKOVANJE")))
                         myDS.Tables(0).ImportRow(myDS.Tables(0).Rows(i))
                     Next
                 End If
