@@ -133,10 +133,10 @@ Public Class RMLabeleReport3x8K
                 If (ds1.Tables(0).Rows(i)("RMS_ULAZ") + ds1.Tables(0).Rows(i)("RMS_IZLAZ")) <> 0 Then
                     ' A package of zero would divide by zero, so it is treated as a single piece.
                     If ds1.Tables(0).Rows(i)("ART_PAKOVANJE") = 0 Then ds1.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
-                    ' Dividing with / gives a Double that is rounded into the Integer: quantity 12
+                    ' Dividing with / gives a Double that is truncated to the Integer: quantity 12
                     ' with package 5 gives 2.4, so 2 labels. The loop starts at 2 because the
                     ' existing row is the first label, so 1 or less adds none.
-                    Pakovanja = (CInt(ds1.Tables(0).Rows(i)("RMS_ULAZ") + ds1.Tables(0).Rows(i)("RMS_IZLAZ")) / ds1.Tables(0).Rows(i)("ART_PAKOVANJE"))
+                    Pakovanja = CInt(Fix(CInt(ds1.Tables(0).Rows(i)("RMS_ULAZ") + ds1.Tables(0).Rows(i)("RMS_IZLAZ")) / ds1.Tables(0).Rows(i)("ART_PAKOVANJE")))
                     For j = 2 To Pakovanja
                         ds1.Tables(0).ImportRow(ds1.Tables(0).Rows(i))
                     Next
