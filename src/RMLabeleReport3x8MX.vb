@@ -139,7 +139,7 @@ Public Class RMLabeleReport3x8MX
           If d.Tables(0).Rows(t)("ART_PAKOVANJE") = 0D Then d.Tables(0).Rows(t)("ART_PAKOVANJE") = 1
           ' The original row already counts as one label, so copies start at 2. Example: 12 in
           ' plus out with a package of 4 gives copies for x = 2 and 3, three labels in all.
-          For x = 2 To CInt(d.Tables(0).Rows(t)("RMS_ULAZ") + d.Tables(0).Rows(t)("RMS_IZLAZ")) / d.Tables(0).Rows(t)("ART_PAKOVANJE")
+          For x = 2 To CInt(Fix(CInt(d.Tables(0).Rows(t)("RMS_ULAZ") + d.Tables(0).Rows(t)("RMS_IZLAZ")) / d.Tables(0).Rows(t)("ART_PAKOVANJE")))
             d.Tables(0).ImportRow(d.Tables(0).Rows(t))
           Next
         End If
