@@ -169,9 +169,9 @@ Public Class RMLabeleReport3x8MXCode
                     End If
 
                     Dim _Kolicina As Integer = DS.Tables(0).Rows(d)("RMS_ULAZ") + DS.Tables(0).Rows(d)("RMS_IZLAZ")
-                    ' Assigning to Integer rounds to the nearest even number. For example, 10 / 4
-                    ' = 2.5 gives 2 labels, and 14 / 4 = 3.5 gives 4 labels.
-                    Dim _Pakovanje As Integer = _Kolicina / DS.Tables(0).Rows(d)("ART_PAKOVANJE")
+                    ' The quotient is truncated to an Integer. For example, 10 / 4
+                    ' = 2.5 gives 2 labels, and 14 / 4 = 3.5 gives 3 labels.
+                    Dim _Pakovanje As Integer = CInt(Fix(_Kolicina / DS.Tables(0).Rows(d)("ART_PAKOVANJE")))
                     ' The existing row is the first label, so a count of 1 or less adds nothing.
                     For f = 2 To _Pakovanje
                         DS.Tables(0).ImportRow(DS.Tables(0).Rows(d))
