@@ -190,7 +190,7 @@ Public Class RMLabeleReport3x8P2
 
                     ' A packaging of 0 counts as 1, which avoids division by zero.
                     If DSIzvj.Tables(0).Rows(i)("ART_PAKOVANJE") = 0D Then DSIzvj.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
-                    For j = 2 To CInt(DSIzvj.Tables(0).Rows(i)("RMS_ULAZ") + DSIzvj.Tables(0).Rows(i)("RMS_IZLAZ")) / DSIzvj.Tables(0).Rows(i)("ART_PAKOVANJE")
+                    For j = 2 To CInt(Fix(CInt(DSIzvj.Tables(0).Rows(i)("RMS_ULAZ") + DSIzvj.Tables(0).Rows(i)("RMS_IZLAZ")) / DSIzvj.Tables(0).Rows(i)("ART_PAKOVANJE")))
                         DSIzvj.Tables(0).ImportRow(DSIzvj.Tables(0).Rows(i))
                     Next
 
