@@ -158,8 +158,8 @@ Public Class RMLabeleReport3x8TEIK
         Next
 
 
-        ' Each label covers one package. Package size 0 is treated as 1. The quotient is rounded
-        ' to even on assignment, so 25/10 gives 2 and 35/10 gives 4. The loop from 2 adds n-1
+        ' Each label covers one package. Package size 0 is treated as 1. The quotient is truncated
+        ' on assignment, so 25/10 gives 2 and 35/10 gives 3. The loop from 2 adds n-1
         ' copies beside the original. The For bound is read once, so new copies are not expanded
         ' again here.
         If isPaketi Then
@@ -168,7 +168,7 @@ Public Class RMLabeleReport3x8TEIK
                     If ds.Tables(0).Rows(i)("ART_PAKOVANJE") = 0 Then
                         ds.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
                     End If
-                    Dim brKolicina As Integer = CInt(ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ")) / ds.Tables(0).Rows(i)("ART_PAKOVANJE")
+                    Dim brKolicina As Integer = CInt(Fix(CInt(ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ")) / ds.Tables(0).Rows(i)("ART_PAKOVANJE")))
                     For j = 2 To brKolicina
                         ds.Tables(0).ImportRow(ds.Tables(0).Rows(i))
                     Next
