@@ -116,8 +116,8 @@ Public Class RMLabeleReport4x10MX
                         DRx.Item("RMS_UNESENIBARKOD") = " "
                         DRx.Item("ART_PAKOVANJE") = 1
                         DRx.Item("ART_JM") = DRy.Item("ART_JM")
-                        DRx.Item("RMS_VPC") = DRy.Item("SKC_CIJENABEZ")
-                        DRx.Item("RMS_MPC") = DRy.Item("SKC_CIJENASA")
+                        DRx.Item("RMS_VPC") = If(VS <> 2 AndAlso Not KaoMPC, DRy.Item("SKC_CIJENASA"), DRy.Item("SKC_CIJENABEZ"))
+                        DRx.Item("RMS_MPC") = If(VS <> 2 AndAlso Not KaoMPC, DRy.Item("SKC_CIJENABEZ"), DRy.Item("SKC_CIJENASA"))
                         DS.Tables(0).Rows.Add(DRx)
                     End If
                 End If
