@@ -120,8 +120,8 @@ Public Class RMLabeleReport4x9M
                         NoviRed.Item("RMS_UNESENIBARKOD") = " "
                         NoviRed.Item("ART_PAKOVANJE") = 1
                         NoviRed.Item("ART_JM") = DefaultRed.Item("ART_JM")
-                        NoviRed.Item("RMS_VPC") = DefaultRed.Item("SKC_CIJENABEZ")
-                        NoviRed.Item("RMS_MPC") = DefaultRed.Item("SKC_CIJENASA")
+                        NoviRed.Item("RMS_VPC") = If(VS <> 2 AndAlso Not KaoMPC, DefaultRed.Item("SKC_CIJENASA"), DefaultRed.Item("SKC_CIJENABEZ"))
+                        NoviRed.Item("RMS_MPC") = If(VS <> 2 AndAlso Not KaoMPC, DefaultRed.Item("SKC_CIJENABEZ"), DefaultRed.Item("SKC_CIJENASA"))
                         pDataSet.Tables(0).Rows.Add(NoviRed)
                     End If
                 End If
