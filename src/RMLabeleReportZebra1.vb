@@ -201,8 +201,7 @@ Public Class RMLabeleReportZebra1
 
         ' Price list items whose PLU is not among the returned rows (a null PLU counts as 0) are
         ' rebuilt from the warehouse price cache. Items missing from the cache get no label. This
-        ' runs after the price step, so these rows always show SKC_CIJENASA as MPC, whatever VS
-        ' and KaoMPC are.
+        ' runs after the price step, so these rows take the same MPC here.
         If DT IsNot Nothing Then
             Dim Postoji As Boolean
             Dim r As DataRow
@@ -240,7 +239,7 @@ Public Class RMLabeleReportZebra1
                         r.Item("ART_PAKOVANJE") = 1
                         r.Item("ART_JM") = cr.Item("ART_JM")
                         r.Item("RMS_VPC") = cr.Item("SKC_CIJENABEZ")
-                        r.Item("RMS_MPC") = cr.Item("SKC_CIJENASA")
+                        r.Item("RMS_MPC") = If(VS <> 2 AndAlso Not KaoMPC, cr.Item("SKC_CIJENABEZ"), cr.Item("SKC_CIJENASA"))
 
                         DS.Tables(0).Rows.Add(r)
 
