@@ -285,7 +285,7 @@ Partial Public Class RMLabeleUpitnaForm
                         NR.Item("ART_PAKOVANJE") = 1
                         NR.Item("ART_JM") = CR.Item("ART_JM")
                         NR.Item("RMS_VPC") = CR.Item("SKC_CIJENABEZ")
-                        NR.Item("RMS_MPC") = CR.Item("SKC_CIJENASA")
+                        NR.Item("RMS_MPC") = If(VS <> 2 AndAlso KaoMPC = False, CR.Item("SKC_CIJENABEZ"), CR.Item("SKC_CIJENASA"))
                         DS.Tables(0).Rows.Add(NR)
                     End If
                 End If
