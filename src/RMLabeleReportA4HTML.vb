@@ -400,7 +400,7 @@ Public Class RMLabeleReportA4HTML
             _htmlTekst = _htmlTekst.Replace("[UV_GRAD]", NullToPrazno(ds.Tables(0).Rows(_i)("UV_GRAD")))
             _htmlTekst = _htmlTekst.Replace("[UV_TEL]", NullToPrazno(ds.Tables(0).Rows(_i)("UV_TEL")))
 
-            ' With a warehouse set but no cache row, [LOKACIJA] stays in the text unreplaced.
+            ' With a warehouse set but no cache row, [LOKACIJA] is removed.
             If Sklad > 0 Then
                 Dim _keys(1) As Object
                 _keys(0) = Sklad
@@ -408,6 +408,8 @@ Public Class RMLabeleReportA4HTML
                 _dr = classCjenovnik.cacheSkladCijene.Rows.Find(_keys)
                 If _dr IsNot Nothing Then
                     _htmlTekst = _htmlTekst.Replace("[LOKACIJA]", NullToPrazno(_dr("SKC_OPIS")))
+                Else
+                    _htmlTekst = _htmlTekst.Replace("[LOKACIJA]", "")
                 End If
             Else
                 _htmlTekst = _htmlTekst.Replace("[LOKACIJA]", "")
@@ -416,7 +418,7 @@ Public Class RMLabeleReportA4HTML
             ' of the control font below.
             _sadrzaj = "<font face='" & ZebraFontName & "' size='" & ZebraFontSize & "'>"
             _sadrzaj = _sadrzaj & _htmlTekst & "</font>"
-            Me.fldHTMLText.Font = New Drawing.Font(Me.fldHTMLText.Font, ZebraFontSize)
+            Me.fldHTMLText.Font = New Drawing.Font(Me.fldHTMLText.Font.Name, CSng(ZebraFontSize), Me.fldHTMLText.Font.Style, Me.fldHTMLText.Font.Unit)
 
             _dr = _dtHTML.NewRow
             _dr("HTMLText") = CType(_sadrzaj, String)
