@@ -28,7 +28,9 @@ Public Class RMLabeleReport4x3BL
                     Exit Sub
                 End If
             Catch ex As Exception
+                cl.Abort()
                 GlobalServiceMessage("RMLabeleReport2x6", ex.ToString)
+                Exit Sub
             End Try
         Else
             Try
@@ -47,7 +49,9 @@ Public Class RMLabeleReport4x3BL
                     Exit Sub
                 End If
             Catch ex As Exception
+                cl.Abort()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
+                Exit Sub
             End Try
         End If
 
@@ -93,10 +97,10 @@ Public Class RMLabeleReport4x3BL
                         ' A package of 1 means the package step makes exactly one label per unit.
                         rowRMS("ART_PAKOVANJE") = 1
                         rowRMS("ART_JM") = r("ART_JM")
-                        ' These rows are added after the price swap, so RMS_MPC always holds
-                        ' SKC_CIJENASA here, whatever VS is.
-                        rowRMS("RMS_VPC") = r("SKC_CIJENABEZ")
-                        rowRMS("RMS_MPC") = r("SKC_CIJENASA")
+                        ' These rows are added after the price swap, so their prices are swapped
+                        ' the same way here.
+                        rowRMS("RMS_VPC") = If(VS <> 2 AndAlso Not KaoMPC, r("SKC_CIJENASA"), r("SKC_CIJENABEZ"))
+                        rowRMS("RMS_MPC") = If(VS <> 2 AndAlso Not KaoMPC, r("SKC_CIJENABEZ"), r("SKC_CIJENASA"))
                         ds.Tables(0).Rows.Add(rowRMS)
                     End If
                 End If
