@@ -409,4 +409,28 @@ Public Class JobsIspisTests
         Assert.Equal(1, r.Pages.Count)
     End Sub
 
+    ' The 4x9B labels of a list (RMLabeleUpitnaForm's layout 4x9B, wholesale prices VS 1): A1 comes from the service,
+    ' A3 (no price kept on the server) from the program's price cache; both print the wholesale price in fldMPC
+    ' (RMS_MPC), A3 its 20 and not its retail 23.40.
+    <Fact>
+    Public Sub ListLabelsOf4x9BFromThePriceCachePrintTheWholesalePriceToo()
+        Pokreni(JobsAlatiTests.Podaci())
+        JobsAlatiTests.Sifre()
+        Assert.True(SacekajDok(Function() classCjenovnik.cacheSkladCijene IsNot Nothing AndAlso classCjenovnik.cacheSkladCijene.Rows.Find(New Object() {1, "A1"}) IsNot Nothing))
+        Dim c = classCjenovnik.cacheSkladCijene.NewRow()
+        c("SKC_SKLADISTE") = 1 : c("SKC_SIFRA") = "A3" : c("SKC_CIJENABEZ") = 20 : c("SKC_CIJENASA") = 23.4 : c("ART_NAZIV") = "Kutija" : c("ART_JM") = "kom"
+        classCjenovnik.cacheSkladCijene.Rows.Add(c)
+        Try
+            Dim dt As New DataTable
+            dt.Columns.Add("SKC_SIFRA") : dt.Columns.Add("PLU", GetType(Integer)) : dt.Columns.Add("KOL", GetType(Integer))
+            dt.Rows.Add("A1", 1, 1) : dt.Rows.Add("A3", 3, 1)
+            Dim r As New RMLabeleReport4x9B(0, 1, "", False, False, dt, 1S)
+            Dim t = r.RmIzvjestaji1.Tables("RobnoTablica")
+            Assert.Equal(10D, CDec(t.Select("RMS_SIFRA = 'A1'").Single()("RMS_MPC")))
+            Assert.Equal(20D, CDec(t.Select("RMS_SIFRA = 'A3'").Single()("RMS_MPC")))
+        Finally
+            classCjenovnik.cacheSkladCijene.Rows.Remove(c)
+        End Try
+    End Sub
+
 End Class
