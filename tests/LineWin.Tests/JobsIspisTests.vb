@@ -433,4 +433,19 @@ Public Class JobsIspisTests
         End Try
     End Sub
 
+    ' The 4x10U labels (RMLabeleUpitnaForm's layout 4x10U) of 40 copies of A1 fill one A4 sheet of 4 x 10: ten rows of the
+    ' detail band fit between the 20-unit top and bottom margins.
+    <Fact>
+    Public Sub FortyLabelsOf4x10UFillOneSheet()
+        Pokreni(JobsAlatiTests.Podaci())
+        JobsAlatiTests.Sifre()
+        Dim dt As New DataTable
+        dt.Columns.Add("SKC_SIFRA") : dt.Columns.Add("PLU", GetType(Integer)) : dt.Columns.Add("KOL", GetType(Integer))
+        dt.Rows.Add("A1", 1, 40)
+        Dim r As New RMLabeleReport4x10U(0, 1, "", True, False, dt, 1S)
+        Assert.Equal(40, r.RmIzvjestaji1.Tables("RobnoTablica").Rows.Count)
+        r.CreateDocument()
+        Assert.Equal(1, r.Pages.Count)
+    End Sub
+
 End Class
