@@ -151,14 +151,14 @@ Public Class RMLabeleReport12x5A
                     End If
                     ' The original row counts as the first label. For example, 24 pieces with a
                     ' package size of 6 give 24/6 = 4, so 3 copies are added.
-                    For poz = 2 To CInt(ds.Tables(0).Rows(i).Item("RMS_ULAZ") + ds.Tables(0).Rows(i).Item("RMS_IZLAZ")) / ds.Tables(0).Rows(i).Item("ART_PAKOVANJE")
+                    For poz = 2 To CInt(Math.Ceiling(CInt(ds.Tables(0).Rows(i).Item("RMS_ULAZ") + ds.Tables(0).Rows(i).Item("RMS_IZLAZ")) / ds.Tables(0).Rows(i).Item("ART_PAKOVANJE")))
                         ds.Tables(0).ImportRow(ds.Tables(0).Rows(i))
                     Next
                 End If
             Next
         End If
 
-        If isKolicinske Then
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For i = 0 To ds.Tables(0).Rows.Count - 1
                     If VD = 72 Then
