@@ -155,9 +155,9 @@ Public Class RMLabeleReport12x5DD
                     If dsSet1.Tables(0).Rows(i)("ART_PAKOVANJE") = 0D Then
                         dsSet1.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
                     End If
-                    ' Package count 0 becomes 1 to avoid dividing by zero. Example: 14 / 4 = 3.5
-                    ' becomes 4 labels, and 10 / 4 = 2.5 becomes 2 (banker's rounding).
-                    Dim BrojPonavljanja As Integer = CInt(dsSet1.Tables(0).Rows(i)("RMS_ULAZ") + dsSet1.Tables(0).Rows(i)("RMS_IZLAZ")) / dsSet1.Tables(0).Rows(i)("ART_PAKOVANJE")
+                    ' Package count 0 becomes 1 to avoid dividing by zero. The quotient is rounded up:
+                    ' 14 / 4 = 3.5 becomes 4 labels, and 10 / 4 = 2.5 becomes 3.
+                    Dim BrojPonavljanja As Integer = CInt(Math.Ceiling(CInt(dsSet1.Tables(0).Rows(i)("RMS_ULAZ") + dsSet1.Tables(0).Rows(i)("RMS_IZLAZ")) / dsSet1.Tables(0).Rows(i)("ART_PAKOVANJE")))
                     ' Counting starts at 2 because the original row already prints one label.
                     For j = 2 To BrojPonavljanja
                         dsSet1.Tables(0).ImportRow(dsSet1.Tables(0).Rows(i))
@@ -166,8 +166,8 @@ Public Class RMLabeleReport12x5DD
             Next i
         End If
 
-        ' This runs over package copies too, so with both flags set each copy is multiplied again.
-        If isKolicinske Then
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
 
             If DT Is Nothing Then
                 For i = 0 To dsSet1.Tables(0).Rows.Count - 1
