@@ -168,15 +168,15 @@ Public Class RMLabeleReport12x5DP
                     ' with packing 4 give 12 / 4 = 3 labels, the row plus copies at i = 2 and 3.
                     ' The outer loop's end value is read once, so the copies appended here are not
                     ' expanded again in this loop.
-                    For i = 2 To CInt(ds.Tables(0).Rows(j)("RMS_ULAZ") + ds.Tables(0).Rows(j)("RMS_IZLAZ")) / ds.Tables(0).Rows(j)("ART_PAKOVANJE")
+                    For i = 2 To CInt(Math.Ceiling(CInt(ds.Tables(0).Rows(j)("RMS_ULAZ") + ds.Tables(0).Rows(j)("RMS_IZLAZ")) / ds.Tables(0).Rows(j)("ART_PAKOVANJE")))
                         ds.Tables(0).ImportRow(ds.Tables(0).Rows(j))
                     Next i
                 End If
             Next j
         End If
 
-        ' This runs after the package step, so rows copied there are repeated again here as well.
-        If isKolicinske Then
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For j = 0 To ds.Tables(0).Rows.Count - 1
                     '-------------------------------------------------------
