@@ -126,7 +126,7 @@ Public Class RMLabeleReport13x5BA
                     ' A package size of zero is stored as 1 so that the division below cannot be
                     ' by zero.
                     If DS.Tables(0).Rows(i)("ART_PAKOVANJE") = 0D Then DS.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
-                    u = CInt(DS.Tables(0).Rows(i)("RMS_ULAZ") + DS.Tables(0).Rows(i)("RMS_IZLAZ")) / DS.Tables(0).Rows(i)("ART_PAKOVANJE")
+                    u = CInt(Math.Ceiling(CInt(DS.Tables(0).Rows(i)("RMS_ULAZ") + DS.Tables(0).Rows(i)("RMS_IZLAZ")) / DS.Tables(0).Rows(i)("ART_PAKOVANJE")))
                     ' The original row is the first label, so copies start at 2. Any u below 2
                     ' adds none.
                     For x = 2 To u
@@ -136,9 +136,8 @@ Public Class RMLabeleReport13x5BA
             Next
         End If
 
-        ' When isPaketi is also set, the copies made for packages are multiplied again here,
-        ' because this loop starts after they were appended.
-        If isKolicinske Then
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For i = 0 To DS.Tables(0).Rows.Count - 1
                     If VD = 72 Then
