@@ -159,16 +159,15 @@ Public Class RMLabeleReport13x5SS
                         ds.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
                     End If
                     ' Starting at 2 makes the original row the first label. For example, 12 units
-                    ' in packages of 4 give 3 labels. When isKolicinske is also set, the quantity
-                    ' loop below copies these rows again.
-                    For ii = 2 To CInt(ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ")) / ds.Tables(0).Rows(i)("ART_PAKOVANJE")
+                    ' in packages of 4 give 3 labels.
+                    For ii = 2 To CInt(Math.Ceiling(CInt(ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ")) / ds.Tables(0).Rows(i)("ART_PAKOVANJE")))
                         ds.Tables(0).ImportRow(ds.Tables(0).Rows(i))
                     Next
                 End If
             Next
         End If
 
-        If isKolicinske Then
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For i = 0 To ds.Tables(0).Rows.Count - 1
                     ' For VD 72 the label count comes from RMS_ZAVISNI_NIV instead of the moved
