@@ -161,15 +161,15 @@ Public Class RMLabeleReport2x2C2
                     End If
                     ' The loop limit is fixed when the loop starts, so appended copies are never
                     ' revisited. Copies start at 2 because the row itself is the first label. For
-                    ' example, 10 in plus 0 out with a package of 4 gives CInt(2.5) = 2 labels.
-                    For VP_ID As Integer = 2 To CInt(CInt(ds.Tables(0).Rows(VRIJ_ID).Item("RMS_ULAZ") + ds.Tables(0).Rows(VRIJ_ID).Item("RMS_IZLAZ")) / ds.Tables(0).Rows(VRIJ_ID).Item("ART_PAKOVANJE"))
+                    ' example, 10 in plus 0 out with a package of 4 gives 2.5, rounded up to 3 labels.
+                    For VP_ID As Integer = 2 To CInt(Math.Ceiling(CInt(ds.Tables(0).Rows(VRIJ_ID).Item("RMS_ULAZ") + ds.Tables(0).Rows(VRIJ_ID).Item("RMS_IZLAZ")) / ds.Tables(0).Rows(VRIJ_ID).Item("ART_PAKOVANJE")))
                         ds.Tables(0).ImportRow(ds.Tables(0).Rows(VRIJ_ID))
                     Next
                 End If
             Next
         End If
 
-        If isKolicinske Then
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For VRIJ_ID = 0 To ds.Tables(0).Rows.Count - 1
                     If VD = 72 Then
