@@ -127,16 +127,15 @@ Public Class RMLabeleReport2x4V
                     ' One label per package: the original row counts as the first, so 24 units in
                     ' packs of 6 add three copies. ImportRow appends at the end, and the loop
                     ' bound is read once, so the copies are not expanded again.
-                    For ix As Integer = 2 To CInt(ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ")) / ds.Tables(0).Rows(i)("ART_PAKOVANJE")
+                    For ix As Integer = 2 To CInt(Math.Ceiling(CInt(ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ")) / ds.Tables(0).Rows(i)("ART_PAKOVANJE")))
                         ds.Tables(0).ImportRow(ds.Tables(0).Rows(i))
                     Next
                 End If
             Next
         End If
 
-        ' This runs after the package copies, so with both options each package copy is multiplied
-        ' again.
-        If isKolicinske Then
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
 
             If DT Is Nothing Then
                 For i As Integer = 0 To ds.Tables(0).Rows.Count - 1
