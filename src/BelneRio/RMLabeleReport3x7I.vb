@@ -214,14 +214,14 @@ Public Class RMLabeleReport3x7I
                     ' + RMS_IZLAZ = 24 with ART_PAKOVANJE = 6 gives rows 2 to 4, so 3 copies and 4
                     ' labels in all. A zero package size is treated as 1, and a sum of zero or
                     ' less adds no copies.
-                    For c = 2 To CInt(ds.Tables(0).Rows(br).Item("RMS_ULAZ") + ds.Tables(0).Rows(br).Item("RMS_IZLAZ")) / ds.Tables(0).Rows(br).Item("ART_PAKOVANJE")
+                    For c = 2 To CInt(Math.Ceiling(CInt(ds.Tables(0).Rows(br).Item("RMS_ULAZ") + ds.Tables(0).Rows(br).Item("RMS_IZLAZ")) / ds.Tables(0).Rows(br).Item("ART_PAKOVANJE")))
                         ds.Tables(0).ImportRow(ds.Tables(0).Rows(br))
                     Next
                 End If
             Next
         End If
 
-        If isKolicinske = True Then
+        If isKolicinske = True AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
 
             If DT Is Nothing Then
 
