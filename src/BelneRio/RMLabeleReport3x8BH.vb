@@ -138,9 +138,9 @@ Public Class RMLabeleReport3x8BH
 
 
         ' One label per package: a row with entry plus exit quantity Q and packaging P gets Q / P
-        ' labels, for example Q 40 and P 10 gives 4. The result is assigned to an Integer, so it
-        ' is truncated: Q 25 and P 10 gives 2.5, which prints 2 labels. A packaging of 0 is treated
-        ' as 1.
+        ' labels, for example Q 40 and P 10 gives 4. The result is rounded up, so a partial package
+        ' gets its label too: Q 25 and P 10 gives 2.5, which prints 3 labels. A packaging of 0 is
+        ' treated as 1.
         If isPaketi Then
             ' The bound is read once when the loop starts, so copies appended by ImportRow are not
             ' expanded again.
@@ -151,7 +151,7 @@ Public Class RMLabeleReport3x8BH
                         ds.Tables(0).Rows(r)("ART_PAKOVANJE") = 1
                     End If
                     zbroj = ds.Tables(0).Rows(r)("RMS_ULAZ") + ds.Tables(0).Rows(r)("RMS_IZLAZ")
-                    n = CInt(Fix(zbroj / ds.Tables(0).Rows(r)("ART_PAKOVANJE")))
+                    n = CInt(Math.Ceiling(zbroj / ds.Tables(0).Rows(r)("ART_PAKOVANJE")))
                     For ii = 2 To n
                         ds.Tables(0).ImportRow(ds.Tables(0).Rows(r))
                     Next
@@ -159,9 +159,8 @@ Public Class RMLabeleReport3x8BH
             Next
         End If
 
-        ' This runs after the package step, so package copies already in the table are expanded by
-        ' quantity as well.
-        If isKolicinske Then
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 Dim n, ii, zbroj As Integer
                 For r = 0 To ds.Tables(0).Rows.Count - 1
