@@ -227,9 +227,9 @@ Optional PopustPos As Decimal = 0)
                         dsLabele.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
                     End If
 
-                    ' The quotient is truncated, so 10 / 4 = 2.5 gives 2 labels. A result below 2
+                    ' The quotient is rounded up, so 10 / 4 = 2.5 gives 3 labels. A result below 2
                     ' leaves only the original row.
-                    For j As Integer = 2 To (CInt(Fix(CInt(dsLabele.Tables(0).Rows(i).Item("RMS_ULAZ") + dsLabele.Tables(0).Rows(i).Item("RMS_IZLAZ")) / dsLabele.Tables(0).Rows(i).Item("ART_PAKOVANJE"))))
+                    For j As Integer = 2 To (CInt(Math.Ceiling(CInt(dsLabele.Tables(0).Rows(i).Item("RMS_ULAZ") + dsLabele.Tables(0).Rows(i).Item("RMS_IZLAZ")) / dsLabele.Tables(0).Rows(i).Item("ART_PAKOVANJE"))))
                         dsLabele.Tables(0).ImportRow(dsLabele.Tables(0).Rows(i))
                     Next
 
@@ -237,9 +237,8 @@ Optional PopustPos As Decimal = 0)
             Next
         End If
 
-        ' If isPaketi was also set, the package copies made above are counted here too and
-        ' multiplied again.
-        If isKolicinske = True Then
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske = True AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             Dim i As Integer
 
             If DT Is Nothing Then
