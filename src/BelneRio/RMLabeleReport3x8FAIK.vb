@@ -140,17 +140,16 @@ Public Class RMLabeleReport3x8FAIK
             Dim i, j As Integer
             Dim odd As Integer
             ' The loop bound is read once, so copies appended by ImportRow are not expanded again
-            ' here. If isKolicinske is also set, the quantity pass below still runs over these
-            ' package copies.
+            ' here.
             For i = 0 To rFinal.Tables(0).Rows.Count - 1
                 If rFinal.Tables(0).Rows(i)("RMS_ULAZ") + rFinal.Tables(0).Rows(i)("RMS_IZLAZ") <> 0D Then
                     If rFinal.Tables(0).Rows(i)("ART_PAKOVANJE") = 0D Then
                         rFinal.Tables(0).Rows(i)("ART_PAKOVANJE") = 1 ' ZA SLUCAJ MOGUCE GRESKE ILI TO NIJE ULAZA ILI PRIJEMA !!!!!!!!!!  ZA SLUCAJ DIVIDE by ZERO
                     End If
-                    ' The quotient is a Double, and it is truncated to an Integer. For
-                    ' example, 10 units in packs of 4 gives 2.5, which becomes 2 labels, and 14
-                    ' gives 3.5, which becomes 3. A result of 1 or less adds no copies.
-                    odd = CInt(Fix(CInt(rFinal.Tables(0).Rows(i)("RMS_ULAZ") + rFinal.Tables(0).Rows(i)("RMS_IZLAZ")) / rFinal.Tables(0).Rows(i)("ART_PAKOVANJE")))
+                    ' The quotient is a Double, and it is rounded up to an Integer. For
+                    ' example, 10 units in packs of 4 gives 2.5, which becomes 3 labels, and 14
+                    ' gives 3.5, which becomes 4. A result of 1 or less adds no copies.
+                    odd = CInt(Math.Ceiling(CInt(rFinal.Tables(0).Rows(i)("RMS_ULAZ") + rFinal.Tables(0).Rows(i)("RMS_IZLAZ")) / rFinal.Tables(0).Rows(i)("ART_PAKOVANJE")))
                     ' The loop starts at 2 because the original row already prints one label.
                     For j = 2 To odd
                         rFinal.Tables(0).ImportRow(rFinal.Tables(0).Rows(i))
@@ -159,7 +158,7 @@ Public Class RMLabeleReport3x8FAIK
             Next
         End If
 
-        If isKolicinske Then
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             Dim i, j As Integer
             If DT Is Nothing Then
                 For i = 0 To rFinal.Tables(0).Rows.Count - 1
