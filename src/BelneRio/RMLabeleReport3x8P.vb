@@ -183,15 +183,15 @@ Public Class RMLabeleReport3x8P
                     ' The loop starts at 2 because the row itself is the first label. For example,
                     ' 12 units with package 4 gives 3 labels, the row plus 2 copies. The upper
                     ' bound is read once, so appended copies are not expanded again here.
-                    For j = 2 To CInt(Fix(CInt(CInt(ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ"))) / ds.Tables(0).Rows(i)("ART_PAKOVANJE")))
+                    For j = 2 To CInt(Math.Ceiling(CInt(CInt(ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ"))) / ds.Tables(0).Rows(i)("ART_PAKOVANJE")))
                         ds.Tables(0).ImportRow(ds.Tables(0).Rows(i))
                     Next
                 End If
             Next
         End If
 
-        ' This runs after the package step, so rows copied there are also in the table here.
-        If isKolicinske Then
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
 
             If DT Is Nothing Then
 
