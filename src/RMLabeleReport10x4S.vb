@@ -153,10 +153,10 @@ Public Class RMLabeleReport10x4S
                 For i = 0 To DS.Tables(0).Rows.Count - 1
                     If DS.Tables(0).Rows(i).Item("RMS_ULAZ") + DS.Tables(0).Rows(i).Item("RMS_IZLAZ") <> 0D Then
                         If DS.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0D Then DS.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
-                        ' Labels = (RMS_ULAZ + RMS_IZLAZ) / ART_PAKOVANJE, rounded to an Integer,
+                        ' Labels = (RMS_ULAZ + RMS_IZLAZ) / ART_PAKOVANJE, rounded up to an Integer,
                         ' e.g. 24 / 6 = 4: the original row plus 3 copies. A count of 1 or less
                         ' keeps just the original.
-                        Dim KOM As Integer = CInt(DS.Tables(0).Rows(i).Item("RMS_ULAZ") + DS.Tables(0).Rows(i).Item("RMS_IZLAZ")) / DS.Tables(0).Rows(i).Item("ART_PAKOVANJE")
+                        Dim KOM As Integer = CInt(Math.Ceiling(CInt(DS.Tables(0).Rows(i).Item("RMS_ULAZ") + DS.Tables(0).Rows(i).Item("RMS_IZLAZ")) / DS.Tables(0).Rows(i).Item("ART_PAKOVANJE")))
                         ' Copies go to the end of the table. The Detail band sorts by RMS_SIFRA,
                         ' so they still print beside the original.
                         For N = 2 To KOM
@@ -168,8 +168,8 @@ Public Class RMLabeleReport10x4S
                 Next
             End If
 
-            ' With isPaketi also set, the package copies made above are multiplied again here.
-            If isKolicinske = True Then
+            ' When both flags are set for a document, the package pass alone decides the number of labels.
+            If isKolicinske = True AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
                 If DT Is Nothing Then
                     For i = 0 To DS.Tables(0).Rows.Count - 1
                         ' For VD 72 the count comes from RMS_ZAVISNI_NIV instead of the quantity.
