@@ -160,7 +160,7 @@ Public Class RMLabeleReport12x5
                     If myDataSet.Tables(0).Rows(r)("ART_PAKOVANJE") = 0 Then myDataSet.Tables(0).Rows(r)("ART_PAKOVANJE") = 1
                     ' The count starts at 2 because the original row is already the first label. A
                     ' result below 2 adds no copies.
-                    For r2 = 2 To (CInt(myDataSet.Tables(0).Rows(r)("RMS_ULAZ") + myDataSet.Tables(0).Rows(r)("RMS_IZLAZ")) / myDataSet.Tables(0).Rows(r)("ART_PAKOVANJE"))
+                    For r2 = 2 To CInt(Math.Ceiling(CInt(myDataSet.Tables(0).Rows(r)("RMS_ULAZ") + myDataSet.Tables(0).Rows(r)("RMS_IZLAZ")) / myDataSet.Tables(0).Rows(r)("ART_PAKOVANJE")))
                         myDataSet.Tables(0).ImportRow(myDataSet.Tables(0).Rows(r))
                     Next
                 End If
@@ -168,7 +168,8 @@ Public Class RMLabeleReport12x5
         End If
 
         '-------------Ponavljam redove po JEDINICAMA MJERE KAO ZAVISNI NIVOI.    
-        If isKolicinske Then
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For r = 0 To myDataSet.Tables(0).Rows.Count - 1
                     ' For this document kind, the count comes from RMS_ZAVISNI_NIV instead of the
@@ -187,8 +188,7 @@ Public Class RMLabeleReport12x5
                 Next
             Else
                 ' Every DT row with a matching code adds KOL minus 1 copies, so a code listed
-                ' twice in DT is repeated twice over. Copies made by the package step are counted
-                ' here too, because they are already in the table when this loop starts.
+                ' twice in DT is repeated twice over.
                 For r = 0 To myDataSet.Tables(0).Rows.Count - 1
                     For r2 = 0 To DT.Rows.Count - 1
                         If myDataSet.Tables(0).Rows(r)("RMS_SIFRA") = DT.Rows(r2)("SKC_SIFRA") Then
