@@ -162,14 +162,14 @@ Public Class RMLabeleReport12x5BRB
 
         ' A For end value is read once, so copies appended by ImportRow are never visited again.
         ' Example: 24 in, 0 out, package 6 gives 4 labels. A package of 0 counts as 1, and the
-        ' Integer result is rounded, so 10 / 4 gives 2.
+        ' result is rounded up, so 10 / 4 gives 3.
         If isPaketi Then
             For i = 0 To S.Tables(0).Rows.Count - 1
                 If (S.Tables(0).Rows(i).Item("RMS_ULAZ") + S.Tables(0).Rows(i).Item("RMS_IZLAZ")) <> 0D Then
                     If S.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0D Then
                         S.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
                     End If
-                    Dim broj As Integer = CInt(S.Tables(0).Rows(i).Item("RMS_ULAZ") + S.Tables(0).Rows(i).Item("RMS_IZLAZ")) / S.Tables(0).Rows(i).Item("ART_PAKOVANJE")
+                    Dim broj As Integer = CInt(Math.Ceiling(CInt(S.Tables(0).Rows(i).Item("RMS_ULAZ") + S.Tables(0).Rows(i).Item("RMS_IZLAZ")) / S.Tables(0).Rows(i).Item("ART_PAKOVANJE")))
                     ' The original row is the first label, so a count of 1 or less adds no copies.
                     For j = 2 To broj
                         S.Tables(0).ImportRow(S.Tables(0).Rows(i))
@@ -179,8 +179,8 @@ Public Class RMLabeleReport12x5BRB
         End If
 
         Dim br As Object
-        ' If isPaketi is also set, each package copy above is repeated again by quantity.
-        If isKolicinske Then
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For i = 0 To S.Tables(0).Rows.Count - 1
                     ' For VD 72 the count comes from RMS_ZAVISNI_NIV instead of the quantity
