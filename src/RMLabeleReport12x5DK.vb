@@ -142,16 +142,15 @@ Public Class RMLabeleReport12x5DK
                     ' Copies go to the end of the table, and the loop bound was read once at the
                     ' start, so copies are never expanded again. Example: RMS_ULAZ 0, RMS_IZLAZ 24
                     ' and ART_PAKOVANJE 6 give 4 labels, the original row plus 3 copies.
-                    For j = 2 To CInt(DS.Tables(0).Rows(i)("RMS_ULAZ") + DS.Tables(0).Rows(i)("RMS_IZLAZ")) / DS.Tables(0).Rows(i)("ART_PAKOVANJE") Step 1
+                    For j = 2 To CInt(Math.Ceiling(CInt(DS.Tables(0).Rows(i)("RMS_ULAZ") + DS.Tables(0).Rows(i)("RMS_IZLAZ")) / DS.Tables(0).Rows(i)("ART_PAKOVANJE"))) Step 1
                         DS.Tables(0).ImportRow(DS.Tables(0).Rows(i))
                     Next
                 End If
             Next
         End If
 
-        ' This count includes any package copies made above, so with both flags set those copies
-        ' are multiplied again.
-        If isKolicinske = True Then
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske = True AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For i = 0 To DS.Tables(0).Rows.Count - 1 Step 1
                     If VD = 72 Then
