@@ -209,11 +209,10 @@ Public Class RMLabeleReport12x5DM
                     If mDataSet.Tables(0).Rows(nI)("ART_PAKOVANJE") = 0D Then
                         mDataSet.Tables(0).Rows(nI)("ART_PAKOVANJE") = 1
                     End If
-                    ' The number of labels is the quantity divided by the package size, then
-                    ' rounded by CInt, which rounds halves to even. For example, 10 / 4 = 2.5
-                    ' rounds to 2, and 14 / 4 = 3.5 rounds to 4. The count starts at 2 because the
-                    ' original row is already the first label.
-                    For nJ = 2 To CInt(CInt(mDataSet.Tables(0).Rows(nI)("RMS_ULAZ") + mDataSet.Tables(0).Rows(nI)("RMS_IZLAZ")) / mDataSet.Tables(0).Rows(nI)("ART_PAKOVANJE"))
+                    ' The number of labels is the quantity divided by the package size, rounded
+                    ' up. For example, 10 / 4 = 2.5 gives 3, and 14 / 4 = 3.5 gives 4. The count
+                    ' starts at 2 because the original row is already the first label.
+                    For nJ = 2 To CInt(Math.Ceiling(CInt(mDataSet.Tables(0).Rows(nI)("RMS_ULAZ") + mDataSet.Tables(0).Rows(nI)("RMS_IZLAZ")) / mDataSet.Tables(0).Rows(nI)("ART_PAKOVANJE")))
                         mDataSet.Tables(0).ImportRow(mDataSet.Tables(0).Rows(nI))
                     Next
                 End If
@@ -221,8 +220,8 @@ Public Class RMLabeleReport12x5DM
         End If
 
 
-        ' The rows copied here include any package copies made above.
-        If isKolicinske Then
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For nI = 0 To mDataSet.Tables(0).Rows.Count - 1
                     ' For document type 72, the label count comes from RMS_ZAVISNI_NIV. For other
