@@ -144,9 +144,9 @@ Public Class RMLabeleReport12x5PK
                     If (IZVJESTAJI1.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0D) Then
                         IZVJESTAJI1.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
                     End If
-                    ' Uses round-to-nearest, not truncation. Example: ulaz+izlaz 12 with packaging
-                    ' 4 gives 3 labels; 10 with packaging 4 gives 2.5, which becomes 2.
-                    Dim Total As Integer = CInt(IZVJESTAJI1.Tables(0).Rows(i).Item("RMS_ULAZ") + IZVJESTAJI1.Tables(0).Rows(i).Item("RMS_IZLAZ")) / IZVJESTAJI1.Tables(0).Rows(i).Item("ART_PAKOVANJE")
+                    ' Rounds up, so a partial package gets its label. Example: ulaz+izlaz 12 with
+                    ' packaging 4 gives 3 labels; 10 with packaging 4 gives 2.5, which becomes 3.
+                    Dim Total As Integer = CInt(Math.Ceiling(CInt(IZVJESTAJI1.Tables(0).Rows(i).Item("RMS_ULAZ") + IZVJESTAJI1.Tables(0).Rows(i).Item("RMS_IZLAZ")) / IZVJESTAJI1.Tables(0).Rows(i).Item("ART_PAKOVANJE")))
                     ' Starts at 2 because the row itself is the first label. ImportRow appends at
                     ' the end, and the For bound was fixed when the loop began, so copies are not
                     ' expanded again here.
