@@ -158,7 +158,7 @@ Public Class RMLabeleReport13x5
                 If DS.Tables(0).Rows(i)("RMS_ULAZ") + DS.Tables(0).Rows(i)("RMS_IZLAZ") <> 0D Then
                     ' A zero package is treated as 1 so the count can be divided by it.
                     If DS.Tables(0).Rows(i)("ART_PAKOVANJE") = 0D Then DS.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
-                    Dim broj As Integer = CInt(DS.Tables(0).Rows(i)("RMS_ULAZ") + DS.Tables(0).Rows(i)("RMS_IZLAZ")) / DS.Tables(0).Rows(i)("ART_PAKOVANJE")
+                    Dim broj As Integer = CInt(Math.Ceiling(CInt(DS.Tables(0).Rows(i)("RMS_ULAZ") + DS.Tables(0).Rows(i)("RMS_IZLAZ")) / DS.Tables(0).Rows(i)("ART_PAKOVANJE")))
                     For s = 2 To broj
                         DS.Tables(0).ImportRow(DS.Tables(0).Rows(i))
                     Next
@@ -167,8 +167,8 @@ Public Class RMLabeleReport13x5
         End If
 
         'Ako isPaket broj kolicinski
-        If isKolicinske Then
-            ' If isPaketi also ran, the rows it copied are in this table and get multiplied again.
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For i = 0 To DS.Tables(0).Rows.Count - 1
                     If VD = 72 Then
