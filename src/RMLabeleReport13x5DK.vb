@@ -167,16 +167,15 @@ Public Class RMLabeleReport13x5DK
                     ' The loop starts at 2 because the row itself is the first label. ImportRow
                     ' appends copies at the end, and the bound is read once, so the copies are not
                     ' expanded again. For example, 8 units in packs of 4 give 2 labels.
-                    For z = 2 To CInt(ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ")) / ds.Tables(0).Rows(i)("ART_PAKOVANJE")
+                    For z = 2 To CInt(Math.Ceiling(CInt(ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ")) / ds.Tables(0).Rows(i)("ART_PAKOVANJE")))
                         ds.Tables(0).ImportRow(ds.Tables(0).Rows(i))
                     Next
                 End If
             Next
         End If
 
-        ' This step counts the rows again, including the package copies from the step above. With
-        ' both flags set the counts multiply: 2 package rows times 8 units give 16 labels.
-        If isKolicinske Then
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For i = 0 To ds.Tables(0).Rows.Count - 1
                     If VD = 72 Then 'RMS_ZAVISNI_NIV
