@@ -177,10 +177,9 @@ Public Class RMLabeleReport13x5EM
             Next i
         End If
 
-        If isKolicinske Then
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
-                ' Copies made by the package step are already in the table and fall inside this
-                ' bound, so each copy is repeated again.
                 For i = 0 To ds.Tables(0).Rows.Count - 1
                     ' For document type 72 the label count comes from RMS_ZAVISNI_NIV instead of
                     ' in plus out.
