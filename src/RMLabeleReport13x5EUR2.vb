@@ -136,12 +136,12 @@ Public Class RMLabeleReport13x5EUR2
 
         If isPaketi = True Then
             ' Rows.Count is read once when the loop starts, so copies added by ImportRow go to the
-            ' end and are not expanded again. Label count is (ULAZ+IZLAZ)/PAKOVANJE rounded to
-            ' even, e.g. 24/6 gives 4 labels, 27/6 = 4.5 gives 4, 33/6 = 5.5 gives 6.
+            ' end and are not expanded again. Label count is (ULAZ+IZLAZ)/PAKOVANJE rounded up,
+            ' e.g. 24/6 gives 4 labels, 27/6 = 4.5 gives 5, 33/6 = 5.5 gives 6.
             For i = 0 To Izvjestaji1.Tables(0).Rows.Count - 1
                 If Izvjestaji1.Tables(0).Rows(i)("RMS_ULAZ") + Izvjestaji1.Tables(0).Rows(i)("RMS_IZLAZ") <> 0D Then
                     If Izvjestaji1.Tables(0).Rows(i)("ART_PAKOVANJE") = 0D Then Izvjestaji1.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
-                    Dim paket As Integer = CInt(Izvjestaji1.Tables(0).Rows(i)("RMS_ULAZ") + Izvjestaji1.Tables(0).Rows(i)("RMS_IZLAZ")) / Izvjestaji1.Tables(0).Rows(i)("ART_PAKOVANJE")
+                    Dim paket As Integer = CInt(Math.Ceiling(CInt(Izvjestaji1.Tables(0).Rows(i)("RMS_ULAZ") + Izvjestaji1.Tables(0).Rows(i)("RMS_IZLAZ")) / Izvjestaji1.Tables(0).Rows(i)("ART_PAKOVANJE")))
                     ' One label already exists, so copies start at 2. A result of 1 or less adds
                     ' none.
                     For j = 2 To paket
@@ -151,7 +151,7 @@ Public Class RMLabeleReport13x5EUR2
             Next i
         End If
 
-        If isKolicinske = True Then
+        If isKolicinske = True AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For i = 0 To Izvjestaji1.Tables(0).Rows.Count - 1
                     ' With VD = 72, RMS_ZAVISNI_NIV gives the label count instead of ULAZ+IZLAZ.
