@@ -110,21 +110,21 @@ Public Class RMLabeleReport1x12
         Dim isR As Integer
         If isPaketi = True Then
             ' The loop bound is read once, so copies appended here are not expanded again in this
-            ' loop, but the quantity step below walks over them too.
+            ' loop.
             For i = 0 To ds.Tables(0).Rows.Count - 1
                 If (ds.Tables(0).Rows(i).Item("RMS_ULAZ") + ds.Tables(0).Rows(i).Item("RMS_IZLAZ")) <> 0D Then
                     ' A zero package size is treated as 1 so the division cannot fail.
                     If ds.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0D Then ds.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
                     ' Starting at 2 counts the original row as the first label. For example, 10
-                    ' units in packages of 4 gives CInt(2.5) = 2 labels.
-                    For j As Integer = 2 To CInt(CInt(ds.Tables(0).Rows(i).Item("RMS_ULAZ") + ds.Tables(0).Rows(i).Item("RMS_IZLAZ")) / ds.Tables(0).Rows(i).Item("ART_PAKOVANJE"))
+                    ' units in packages of 4 gives 2.5, rounded up to 3 labels.
+                    For j As Integer = 2 To CInt(Math.Ceiling(CInt(ds.Tables(0).Rows(i).Item("RMS_ULAZ") + ds.Tables(0).Rows(i).Item("RMS_IZLAZ")) / ds.Tables(0).Rows(i).Item("ART_PAKOVANJE")))
                         ds.Tables(0).ImportRow(ds.Tables(0).Rows(i))
                     Next
                 End If
             Next
         End If
 
-        If isKolicinske = True Then
+        If isKolicinske = True AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For i = 0 To ds.Tables(0).Rows.Count - 1
                     ' Document type 72 repeats by the dependent count instead of the moved
