@@ -133,25 +133,24 @@ Public Class RMLabeleReport1x6
             Dim i1, i2 As Integer
             ' VB evaluates the For bound once, so copies appended by ImportRow are not revisited
             ' here. A zero pack size is set to 1 first to avoid dividing by zero. Example: entry
-            ' 12, pack 4 gives 12/4 = 3 labels (2 copies). CInt rounds half to even, so 10/4 = 2.5
-            ' gives 2 labels.
+            ' 12, pack 4 gives 12/4 = 3 labels (2 copies). The quotient is rounded up, so 10/4 = 2.5
+            ' gives 3 labels.
             For i1 = 0 To Ds.Tables(0).Rows.Count - 1
                 If (NullToNula(Ds.Tables(0).Rows(i1).Item("RMS_ULAZ")) + NullToNula(Ds.Tables(0).Rows(i1).Item("RMS_IZLAZ"))) <> 0D Then
                     If Ds.Tables(0).Rows(i1).Item("ART_PAKOVANJE") = 0D Then
                         Ds.Tables(0).Rows(i1).Item("ART_PAKOVANJE") = 1
                     End If
-                    For i2 = 2 To CInt((CInt(Ds.Tables(0).Rows(i1).Item("RMS_ULAZ") + Ds.Tables(0).Rows(i1).Item("RMS_IZLAZ"))) / Ds.Tables(0).Rows(i1).Item("ART_PAKOVANJE"))
+                    For i2 = 2 To CInt(Math.Ceiling((CInt(Ds.Tables(0).Rows(i1).Item("RMS_ULAZ") + Ds.Tables(0).Rows(i1).Item("RMS_IZLAZ"))) / Ds.Tables(0).Rows(i1).Item("ART_PAKOVANJE")))
                         Ds.Tables(0).ImportRow(Ds.Tables(0).Rows(i1))
                     Next
                 End If
             Next
         End If
 
-        If isKolicinske Then
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 If VD = 72 Then
-                    ' When isPaketi is also set, these passes start with a fresh row count, so
-                    ' they also repeat the package copies made above.
                     For i = 0 To Ds.Tables(0).Rows.Count - 1        ' napravi duple redove za kolicinske
                         If CInt(Ds.Tables(0).Rows(i).Item("RMS_ZAVISNI_NIV")) > 0 Then
                             For i2 = 2 To CInt(Ds.Tables(0).Rows(i).Item("RMS_ZAVISNI_NIV"))
