@@ -117,15 +117,15 @@ Public Class RMLabeleReport2x2M
                     ' A zero package size becomes 1 so the division below cannot fail.
                     If DS.Tables(0).Rows(index)("ART_PAKOVANJE") = 0 Then DS.Tables(0).Rows(index)("ART_PAKOVANJE") = 1
                     ' ImportRow adds copies after the original, giving
-                    ' CInt((ULAZ+IZLAZ)/pakovanje) labels in total; for example 24/6 gives 4, and
-                    ' 25/6 also gives 4.
-                    For ii = 2 To CInt((CInt(DS.Tables(0).Rows(index)("RMS_ULAZ") + DS.Tables(0).Rows(index)("RMS_IZLAZ"))) / DS.Tables(0).Rows(index)("ART_PAKOVANJE"))
+                    ' (ULAZ+IZLAZ)/pakovanje rounded up labels in total; for example 24/6 gives 4, and
+                    ' 25/6 gives 5.
+                    For ii = 2 To CInt(Math.Ceiling((CInt(DS.Tables(0).Rows(index)("RMS_ULAZ") + DS.Tables(0).Rows(index)("RMS_IZLAZ"))) / DS.Tables(0).Rows(index)("ART_PAKOVANJE")))
                         DS.Tables(0).ImportRow(DS.Tables(0).Rows(index))
                     Next
                 End If
             Next
         End If
-        If isKolicinske Then
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For index = 0 To DS.Tables(0).Rows.Count - 1
                     ' With VD 72 the copy count comes from RMS_ZAVISNI_NIV instead of ULAZ+IZLAZ.
