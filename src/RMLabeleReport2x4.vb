@@ -139,19 +139,18 @@ Public Class RMLabeleReport2x4
                         objDS.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
                     End If
 
-                    ' Each row already prints once, so this adds (quantity / package) - 1 copies,
-                    ' e.g. ULAZ 10 + IZLAZ 0 with package 4 gives CInt(2.5) = 2 labels in total.
+                    ' Each row already prints once, so this adds (quantity / package, rounded up) - 1
+                    ' copies, e.g. ULAZ 10 + IZLAZ 0 with package 4 gives 2.5, so 3 labels in total.
                     ' The copies go to the end of the table, but the loop end was fixed at the
                     ' start, so they are not expanded again.
-                    For p As Integer = 2 To CInt((CInt(objDS.Tables(0).Rows(i).Item("RMS_ULAZ") + objDS.Tables(0).Rows(i).Item("RMS_IZLAZ")) / objDS.Tables(0).Rows(i).Item("ART_PAKOVANJE")))
+                    For p As Integer = 2 To CInt(Math.Ceiling((CInt(objDS.Tables(0).Rows(i).Item("RMS_ULAZ") + objDS.Tables(0).Rows(i).Item("RMS_IZLAZ")) / objDS.Tables(0).Rows(i).Item("ART_PAKOVANJE"))))
                         objDS.Tables(0).ImportRow(objDS.Tables(0).Rows(i))
                     Next
                 End If
             Next
         End If
-        ' This runs over the table after any package copies were added, so package copies are
-        ' multiplied again when both flags are set.
-        If isKolicinske = True Then
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske = True AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For i = 0 To objDS.Tables(0).Rows.Count - 1
                     ' For VD 72 the copy count comes from RMS_ZAVISNI_NIV instead of the document
