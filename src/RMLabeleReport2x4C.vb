@@ -128,16 +128,15 @@ Public Class RMLabeleReport2x4C
                     If DS.Tables(0).Rows(i)("ART_PAKOVANJE") = 0D Then
                         DS.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
                     End If
-                    For k = 2 To CInt(DS.Tables(0).Rows(i)("RMS_ULAZ") + DS.Tables(0).Rows(i)("RMS_IZLAZ")) / DS.Tables(0).Rows(i)("ART_PAKOVANJE")
+                    For k = 2 To CInt(Math.Ceiling(CInt(DS.Tables(0).Rows(i)("RMS_ULAZ") + DS.Tables(0).Rows(i)("RMS_IZLAZ")) / DS.Tables(0).Rows(i)("ART_PAKOVANJE")))
                         DS.Tables(0).ImportRow(DS.Tables(0).Rows(i))
                     Next
                 End If
             Next
         End If
 
-        ' This runs after the package copies, so when both flags are set each package copy is
-        ' multiplied again.
-        If isKolicinske Then
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For i = 0 To DS.Tables(0).Rows.Count - 1
                     ' For VD 72, the copy count comes from RMS_ZAVISNI_NIV instead of ULAZ+IZLAZ.
