@@ -135,16 +135,15 @@ Public Class RMLabeleReport2x4CP
                     If ds.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0D Then
                         ds.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
                     End If
-                    For j As Int32 = 2 To CInt(ds.Tables(0).Rows(i).Item("RMS_ULAZ") + ds.Tables(0).Rows(i).Item("RMS_IZLAZ")) / ds.Tables(0).Rows(i).Item("ART_PAKOVANJE")
+                    For j As Int32 = 2 To CInt(Math.Ceiling(CInt(ds.Tables(0).Rows(i).Item("RMS_ULAZ") + ds.Tables(0).Rows(i).Item("RMS_IZLAZ")) / ds.Tables(0).Rows(i).Item("ART_PAKOVANJE")))
                         ds.Tables(0).ImportRow(ds.Tables(0).Rows(i))
                     Next
                 End If
             Next
         End If
 
-        ' This runs after package expansion, and its loop bound includes the package copies, so
-        ' every package copy is multiplied by the quantity as well.
-        If isKolicinske Then
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For i As Int32 = 0 To ds.Tables(0).Rows.Count - 1
                     If VD = 72 Then
