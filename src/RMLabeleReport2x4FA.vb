@@ -139,7 +139,7 @@ Public Class RMLabeleReport2x4FA
                     ' A For bound is evaluated once, so rows appended by ImportRow are not
                     ' expanded again here. Example: quantity 24 and package 6 run copies 2 to 4,
                     ' giving four labels in all.
-                    For PAkovanje = 2 To CInt(tmp_print.Tables(0).Rows(Provjera)("RMS_ULAZ") + tmp_print.Tables(0).Rows(Provjera)("RMS_IZLAZ")) / tmp_print.Tables(0).Rows(Provjera)("ART_PAKOVANJE")
+                    For PAkovanje = 2 To CInt(Math.Ceiling(CInt(tmp_print.Tables(0).Rows(Provjera)("RMS_ULAZ") + tmp_print.Tables(0).Rows(Provjera)("RMS_IZLAZ")) / tmp_print.Tables(0).Rows(Provjera)("ART_PAKOVANJE")))
                         tmp_print.Tables(0).ImportRow(tmp_print.Tables(0).Rows(Provjera))
                     Next
                 End If
@@ -148,9 +148,8 @@ Public Class RMLabeleReport2x4FA
         End If
 
 
-        ' When isPaketi is also set, this pass walks the package copies made above as well and
-        ' multiplies them again.
-        If isKolicinske Then
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
 
 
             If DT Is Nothing Then
