@@ -163,7 +163,7 @@ Public Class RMLabeleReport3x13
                 ' of 6 give 4 labels. A package size of zero counts as 1.
                 If NullToNula(ReportData.Tables(0).Rows(i)("RMS_ULAZ")) + NullToNula(ReportData.Tables(0).Rows(i)("RMS_IZLAZ")) <> 0D Then
                     If ReportData.Tables(0).Rows(i)("ART_PAKOVANJE") = 0D Then ReportData.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
-                    Dim BR_PAK As Integer = CInt(ReportData.Tables(0).Rows(i)("RMS_ULAZ") + ReportData.Tables(0).Rows(i)("RMS_IZLAZ")) / ReportData.Tables(0).Rows(i)("ART_PAKOVANJE")
+                    Dim BR_PAK As Integer = CInt(Math.Ceiling(CInt(ReportData.Tables(0).Rows(i)("RMS_ULAZ") + ReportData.Tables(0).Rows(i)("RMS_IZLAZ")) / ReportData.Tables(0).Rows(i)("ART_PAKOVANJE")))
                     For j = 2 To BR_PAK
                         ReportData.Tables(0).ImportRow(ReportData.Tables(0).Rows(i))
                     Next
@@ -171,9 +171,8 @@ Public Class RMLabeleReport3x13
             Next
         End If
         'rucenje sa cjenovnika
-        If isKolicinske Then
-            ' This runs after the package copies, so with both options each package label is
-            ' repeated by quantity as well.
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For i = 0 To ReportData.Tables(0).Rows.Count - 1
 
