@@ -195,9 +195,9 @@ Public Class RMLabeleReport3x4ED
                         DS.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
                     End If
                     ' Example: 24 units ÷ 6 per package = 4 labels, the original row plus 3
-                    ' copies. CInt rounds, so 25 ÷ 6 also gives 4. A negative total gives no
+                    ' copies. The quotient is rounded up, so 25 ÷ 6 gives 5. A negative total gives no
                     ' copies.
-                    Dim brPak As Integer = CInt((CInt(DS.Tables(0).Rows(i)("RMS_ULAZ") + DS.Tables(0).Rows(i)("RMS_IZLAZ"))) / DS.Tables(0).Rows(i)("ART_PAKOVANJE"))
+                    Dim brPak As Integer = CInt(Math.Ceiling((CInt(DS.Tables(0).Rows(i)("RMS_ULAZ") + DS.Tables(0).Rows(i)("RMS_IZLAZ"))) / DS.Tables(0).Rows(i)("ART_PAKOVANJE")))
                     ' Starts at 2 because the existing row is already the first label.
                     For j As Integer = 2 To brPak
                         'za svaki paket dodajem novi red labele
@@ -207,9 +207,8 @@ Public Class RMLabeleReport3x4ED
             Next
         End If
         'za auto kolicinu auto dodajem istu sifru-semplove=KOLICINA
-        If isKolicinske Then
-            ' This runs after the package copies, so when both flags are set each package copy is
-            ' multiplied by its quantity too.
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For i As Integer = 0 To DS.Tables(0).Rows.Count - 1
                     If VD = RacunarskaManagerVrstaDokumenta.Dokument.Otpremnica Then
