@@ -118,22 +118,22 @@ Public Class RMLabeleReport3x5QC
 
       If isPaketi Then
         ' The loop bound is read once, so copies appended here are not expanded again in this
-        ' loop. The quantity pass below does multiply them again when both flags are set. Example:
-        ' ULAZ+IZLAZ 24 and ART_PAKOVANJE 6 give 4 labels, the original row plus 3 copies. CInt
-        ' rounds half to even, so 10/4 gives 2 labels.
+        ' loop. With both flags set for a document the quantity pass below does not run. Example:
+        ' ULAZ+IZLAZ 24 and ART_PAKOVANJE 6 give 4 labels, the original row plus 3 copies. The
+        ' quotient is rounded up, so 10/4 gives 3 labels.
         For i = 0 To ds.Tables(0).Rows.Count - 1
           If NullToNula(ds.Tables(0).Rows(i).Item("RMS_ULAZ")) + NullToNula(ds.Tables(0).Rows(i).Item("RMS_IZLAZ")) <> 0D Then
             If ds.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0D Then
               ds.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
             End If
-            For y = 2 To CInt(CInt(ds.Tables(0).Rows(i).Item("RMS_ULAZ") + ds.Tables(0).Rows(i).Item("RMS_IZLAZ")) / ds.Tables(0).Rows(i).Item("ART_PAKOVANJE"))
+            For y = 2 To CInt(Math.Ceiling(CInt(ds.Tables(0).Rows(i).Item("RMS_ULAZ") + ds.Tables(0).Rows(i).Item("RMS_IZLAZ")) / ds.Tables(0).Rows(i).Item("ART_PAKOVANJE")))
               ds.Tables(0).ImportRow(ds.Tables(0).Rows(i))
             Next
           End If
         Next
       End If
 
-      If isKolicinske Then
+      If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
         If DT Is Nothing Then
           For i = 0 To ds.Tables(0).Rows.Count - 1
             If VD = 72 Then
