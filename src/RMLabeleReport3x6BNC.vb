@@ -149,7 +149,7 @@ Public Class RMLabeleReport3x6BNC
 
         If isPaketi Then
             For i = 0 To DS.Tables(0).Rows.Count - 1
-                ' The label count is quantity divided by package size, rounded by CInt. For
+                ' The label count is quantity divided by package size, rounded up. For
                 ' example, 24 pieces in packages of 6 give 4 labels: the original row plus 3
                 ' copies. A size of 0 is treated as 1.
                 If NullToNula(DS.Tables(0).Rows(i)("RMS_ULAZ")) + NullToNula(DS.Tables(0).Rows(i)("RMS_IZLAZ")) <> 0 Then
@@ -159,16 +159,15 @@ Public Class RMLabeleReport3x6BNC
                     ' The loop starts at 2 because the original row already makes one label.
                     ' ImportRow appends to this same table, but the For bound is fixed at the
                     ' start, so copies are not copied again in this pass.
-                    For j = 2 To CInt(CInt(DS.Tables(0).Rows(i)("RMS_ULAZ") + DS.Tables(0).Rows(i)("RMS_IZLAZ")) / DS.Tables(0).Rows(i)("ART_PAKOVANJE"))
+                    For j = 2 To CInt(Math.Ceiling(CInt(DS.Tables(0).Rows(i)("RMS_ULAZ") + DS.Tables(0).Rows(i)("RMS_IZLAZ")) / DS.Tables(0).Rows(i)("ART_PAKOVANJE")))
                         DS.Tables(0).ImportRow(DS.Tables(0).Rows(i))
                     Next
                 End If
             Next
         End If
 
-        ' This runs after the package pass, so its copies are counted again and both options
-        ' multiply.
-        If isKolicinske Then
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For i = 0 To DS.Tables(0).Rows.Count - 1
                     ' Document type 72 takes its label count from RMS_ZAVISNI_NIV instead of the
