@@ -159,9 +159,9 @@ Public Class RMLabeleReport3x8A
                         DS1.Tables(0).Rows(I)("ART_PAKOVANJE") = 1
                     End If
                     ' The original row counts as the first label. For example, with quantity 25
-                    ' and packaging 6, 25/6 rounds to 4, giving the row plus 3 copies. Zero
+                    ' and packaging 6, 25/6 rounds up to 5, giving the row plus 4 copies. Zero
                     ' packaging is set to 1 first to avoid dividing by zero.
-                    Dim COUNTER As Integer = CInt(CInt(DS1.Tables(0).Rows(I)("RMS_ULAZ") + DS1.Tables(0).Rows(I)("RMS_IZLAZ")) / DS1.Tables(0).Rows(I)("ART_PAKOVANJE"))
+                    Dim COUNTER As Integer = CInt(Math.Ceiling(CInt(DS1.Tables(0).Rows(I)("RMS_ULAZ") + DS1.Tables(0).Rows(I)("RMS_IZLAZ")) / DS1.Tables(0).Rows(I)("ART_PAKOVANJE")))
                     For J As Integer = 2 To COUNTER
                         DS1.Tables(0).ImportRow(DS1.Tables(0).Rows(I))
                     Next
@@ -169,9 +169,8 @@ Public Class RMLabeleReport3x8A
             Next
         End If
 
-        ' This pass sees the table grown by the package pass, so with both options on, package
-        ' copies are copied again per quantity.
-        If isKolicinske Then
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For I As Integer = 0 To DS1.Tables(0).Rows.Count - 1
                     ' Ulaz=U     33
