@@ -145,14 +145,14 @@ Public Class RMLabeleReport3x8AT
     ' Label count is the quantity divided by package size, with zero treated as 1. Example: 24
     ' received in packages of 6 gives 4 labels, the original row plus 3 copies.
     If isPaketi = True Then
-      ' VB reads the loop bound once, so appended copies are not revisited here. The quantity step
-      ' below does see them and multiplies them again.
+      ' VB reads the loop bound once, so appended copies are not revisited here. With both flags set
+      ' for a document the quantity step below does not run.
       For i = 0 To ds.Tables(0).Rows.Count - 1
         If NullToNula(ds.Tables(0).Rows(i).Item("RMS_ULAZ")) + NullToNula(ds.Tables(0).Rows(i).Item("RMS_IZLAZ")) <> 0 Then
           If ds.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0 Then
             ds.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
           End If
-          Colicina = CInt(ds.Tables(0).Rows(i).Item("RMS_ULAZ") + ds.Tables(0).Rows(i).Item("RMS_IZLAZ")) / ds.Tables(0).Rows(i).Item("ART_PAKOVANJE")
+          Colicina = CInt(Math.Ceiling(CInt(ds.Tables(0).Rows(i).Item("RMS_ULAZ") + ds.Tables(0).Rows(i).Item("RMS_IZLAZ")) / ds.Tables(0).Rows(i).Item("ART_PAKOVANJE")))
           ' The row itself is the first label, so a count of 1 or less adds nothing.
           For j = 2 To Colicina
             ds.Tables(0).ImportRow(ds.Tables(0).Rows(i))
@@ -161,7 +161,7 @@ Public Class RMLabeleReport3x8AT
       Next i
     End If
 
-    If isKolicinske Then
+    If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
       If DT Is Nothing Then
         For i = 0 To ds.Tables(0).Rows.Count - 1
           If VD = 72 Then
