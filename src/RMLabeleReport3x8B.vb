@@ -114,14 +114,14 @@ Public Class RMLabeleReport3x8B
 					' ULAZ plus IZLAZ divided by the package size gives the label count, and the
 					' original row is the first label. For example, 24 units in packs of 6 gives 4
 					' labels, so 3 copies are appended.
-					For jj = 2 To CInt(CInt(ds.Tables(0).Rows(ii).Item("RMS_ULAZ") + ds.Tables(0).Rows(ii).Item("RMS_IZLAZ")) / ds.Tables(0).Rows(ii).Item("ART_PAKOVANJE"))
+					For jj = 2 To CInt(Math.Ceiling(CInt(ds.Tables(0).Rows(ii).Item("RMS_ULAZ") + ds.Tables(0).Rows(ii).Item("RMS_IZLAZ")) / ds.Tables(0).Rows(ii).Item("ART_PAKOVANJE")))
 						ds.Tables(0).ImportRow(ds.Tables(0).Rows(ii))
 					Next
 				End If
 			Next
 		End If
 
-		If isKolicinske Then
+		If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
 
 			If DT Is Nothing Then
 
