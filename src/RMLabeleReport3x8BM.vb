@@ -148,10 +148,10 @@ Public Class RMLabeleReport3x8BM
                         dsPomocna.Tables(0).Rows(I)("ART_PAKOVANJE") = 1
                     End If
 
-                    ' Label count is (RMS_ULAZ + RMS_IZLAZ) / ART_PAKOVANJE, rounded by CInt. For
+                    ' Label count is (RMS_ULAZ + RMS_IZLAZ) / ART_PAKOVANJE, rounded up. For
                     ' example, 24 units in packages of 6 gives 4 labels: the original row plus 3
                     ' copies. A result of 1 or less adds no copies.
-                    For J = 2 To CInt((CInt(dsPomocna.Tables(0).Rows(I)("RMS_ULAZ") + dsPomocna.Tables(0).Rows(I)("RMS_IZLAZ"))) / dsPomocna.Tables(0).Rows(I)("ART_PAKOVANJE"))
+                    For J = 2 To CInt(Math.Ceiling((CInt(dsPomocna.Tables(0).Rows(I)("RMS_ULAZ") + dsPomocna.Tables(0).Rows(I)("RMS_IZLAZ"))) / dsPomocna.Tables(0).Rows(I)("ART_PAKOVANJE")))
                         ' ImportRow appends copies at the end of the table. The loop bounds are
                         ' evaluated once, so copies are not copied again. The Detail band sorts by
                         ' RMS_SIFRA, which brings the copies back next to their item.
@@ -161,7 +161,7 @@ Public Class RMLabeleReport3x8BM
             Next
         End If
 
-        If isKolicinske = True Then
+        If isKolicinske = True AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For I = 0 To dsPomocna.Tables(0).Rows.Count - 1
                     If VD = 72 Then
