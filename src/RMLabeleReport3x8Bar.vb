@@ -446,10 +446,10 @@ Public Class RMLabeleReport3x8Bar
                     If NS.Tables(0).Rows(Z).Item("ART_PAKOVANJE") = 0D Then NS.Tables(0).Rows(Z).Item("ART_PAKOVANJE") = 1
                     ' The row itself is the first label, so the loop starts at 2. For example, a
                     ' quantity of 12 with a package of 4 gives 3 labels, which is 2 copies added.
-                    For RED = 2 To CInt(Fix(CInt(NS.Tables(0).Rows(Z).Item("RMS_ULAZ") + NS.Tables(0).Rows(Z).Item("RMS_IZLAZ")) / NS.Tables(0).Rows(Z).Item("ART_PAKOVANJE")))
+                    For RED = 2 To CInt(Math.Ceiling(CInt(NS.Tables(0).Rows(Z).Item("RMS_ULAZ") + NS.Tables(0).Rows(Z).Item("RMS_IZLAZ")) / NS.Tables(0).Rows(Z).Item("ART_PAKOVANJE")))
                         ' The loop bound is read once, so copies appended here are not expanded
-                        ' again in this loop. They are expanded again by the quantity step when
-                        ' isKolicinske is also set.
+                        ' again in this loop. With isKolicinske also set the quantity step does
+                        ' not run.
                         NS.Tables(0).ImportRow(NS.Tables(0).Rows(Z))
                     Next
 
@@ -458,7 +458,7 @@ Public Class RMLabeleReport3x8Bar
 
         End If
 
-        If isKolicinske Then
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For Z = 0 To NS.Tables(0).Rows.Count - 1
                     ' For VD 72, the label count comes from RMS_ZAVISNI_NIV instead of the
