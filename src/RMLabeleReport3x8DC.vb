@@ -136,7 +136,7 @@ Public Class RMLabeleReport3x8DC
             For i = 0 To ds.Tables(0).Rows.Count - 1
                 If ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ") <> 0 Then
                     If ds.Tables(0).Rows(i)("ART_PAKOVANJE") = 0 Then ds.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
-                    Dim Kol = CInt(Fix(CInt(ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ")) / ds.Tables(0).Rows(i)("ART_PAKOVANJE")))
+                    Dim Kol = CInt(Math.Ceiling(CInt(ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ")) / ds.Tables(0).Rows(i)("ART_PAKOVANJE")))
                     For j = 2 To Kol
                         ds.Tables(0).ImportRow(ds.Tables(0).Rows(i))
                     Next
@@ -144,7 +144,7 @@ Public Class RMLabeleReport3x8DC
             Next
         End If
 
-        If isKolicinske Then
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For i = 0 To ds.Tables(0).Rows.Count - 1
                     If VD = 72 Then
