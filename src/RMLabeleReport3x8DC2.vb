@@ -142,16 +142,15 @@ Public Class RMLabeleReport3x8DC2
             For index = 0 To ds.Tables(0).Rows.Count - 1
                 If ds.Tables(0).Rows(index).Item("RMS_ULAZ") + ds.Tables(0).Rows(index).Item("RMS_IZLAZ") <> 0 Then
                     If ds.Tables(0).Rows(index).Item("ART_PAKOVANJE") = 0 Then ds.Tables(0).Rows(index).Item("ART_PAKOVANJE") = 1
-                    For i As Integer = 2 To CInt(Fix(CInt(ds.Tables(0).Rows(index).Item("RMS_ULAZ") + ds.Tables(0).Rows(index).Item("RMS_IZLAZ")) / ds.Tables(0).Rows(index).Item("ART_PAKOVANJE")))
+                    For i As Integer = 2 To CInt(Math.Ceiling(CInt(ds.Tables(0).Rows(index).Item("RMS_ULAZ") + ds.Tables(0).Rows(index).Item("RMS_IZLAZ")) / ds.Tables(0).Rows(index).Item("ART_PAKOVANJE")))
                         ds.Tables(0).ImportRow(ds.Tables(0).Rows(index))
                     Next
                 End If
             Next
         End If
 
-        ' Runs after the package copies, so with both options every package copy is multiplied
-        ' again.
-        If isKolicinske Then
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For index = 0 To ds.Tables(0).Rows.Count - 1
                     If VD = 72 Then
