@@ -157,16 +157,16 @@ Public Class RMLabeleReport3x8E
                     ' The original row already counts as the first label, so the loop adds only
                     ' the rest. For example, 12 units in packs of 4 give 3 labels, which is 2
                     ' copies. The For bound is fixed on entry, so copies added at the end are not
-                    ' expanded again in this pass. A partial pack gets no label, so 10 units in
-                    ' packs of 4 give 2 labels.
-                    For j = 2 To CInt(Fix(CInt(ds.Tables(0).Rows(i).Item("RMS_ULAZ") + ds.Tables(0).Rows(i).Item("RMS_IZLAZ")) / ds.Tables(0).Rows(i).Item("ART_PAKOVANJE")))
+                    ' expanded again in this pass. A partial pack gets its own label, so 10 units in
+                    ' packs of 4 give 3 labels.
+                    For j = 2 To CInt(Math.Ceiling(CInt(ds.Tables(0).Rows(i).Item("RMS_ULAZ") + ds.Tables(0).Rows(i).Item("RMS_IZLAZ")) / ds.Tables(0).Rows(i).Item("ART_PAKOVANJE")))
                         ds.Tables(0).ImportRow(ds.Tables(0).Rows(i))
                     Next
                 End If
             Next
         End If
 
-        If isKolicinske Then
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             'svaki red u tabelu onoliko puta koliko jedinica ima u RMS_ULAZ koji može biti radi 2 razloga
             '1. ili morh pomoću popisa kod računanja R.N. prebaceg onoliko redova koliko ima na polici
             '2. ili pomoću aktivne stavke Max_Broj_Jedinica koja se vidi pomoću koje poruke se unose artikli kod prijema
