@@ -133,14 +133,14 @@ Public Class RMLabeleReport3x8EA
             Next i
         End If
 
-        ' Copies per row are (RMS_ULAZ + RMS_IZLAZ) / ART_PAKOVANJE, truncated, e.g. 24 in
+        ' Copies per row are (RMS_ULAZ + RMS_IZLAZ) / ART_PAKOVANJE, rounded up, e.g. 24 in
         ' packs of 6 gives 4 labels. The loop bound is read once, so imported copies are not
         ' expanded again.
         If isPaketi Then
             For i As Integer = 0 To Ds1.Tables(0).Rows.Count - 1
                 If Ds1.Tables(0).Rows(i).Item("RMS_ULAZ") + Ds1.Tables(0).Rows(i).Item("RMS_IZLAZ") <> 0 Then
                     If Ds1.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0 Then Ds1.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
-                    Dim JedinicaPakovanja As Integer = CInt(Fix(CInt(Ds1.Tables(0).Rows(i).Item("RMS_ULAZ") + Ds1.Tables(0).Rows(i).Item("RMS_IZLAZ")) / (Ds1.Tables(0).Rows(i).Item("ART_PAKOVANJE"))))
+                    Dim JedinicaPakovanja As Integer = CInt(Math.Ceiling(CInt(Ds1.Tables(0).Rows(i).Item("RMS_ULAZ") + Ds1.Tables(0).Rows(i).Item("RMS_IZLAZ")) / (Ds1.Tables(0).Rows(i).Item("ART_PAKOVANJE"))))
                     For j As Integer = 2 To JedinicaPakovanja
                         Ds1.Tables(0).ImportRow(Ds1.Tables(0).Rows(i))
                     Next
@@ -148,9 +148,8 @@ Public Class RMLabeleReport3x8EA
             Next
         End If
 
-        ' This runs after the package step over all rows, including package copies, so when both
-        ' flags are set the counts multiply.
-        If isKolicinske Then
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If IsNothing(DT) Then
                 For i As Integer = 0 To Ds1.Tables(0).Rows.Count - 1
                     ' For VD 72 the label count comes from RMS_ZAVISNI_NIV instead of the moved
