@@ -153,7 +153,7 @@ Public Class RMLabeleReport3x8EUR2
                     If dsIzvjestaji.Tables(0).Rows(idx).Item("ART_PAKOVANJE") = 0D Then dsIzvjestaji.Tables(0).Rows(idx).Item("ART_PAKOVANJE") = 1
                     ' The original row is the first label; quantity 12 in packages of 4 gives 12 /
                     ' 4 = 3 labels, two of them imported copies.
-                    For idx2 = 2 To CInt(Fix(CInt(dsIzvjestaji.Tables(0).Rows(idx).Item("RMS_ULAZ") + dsIzvjestaji.Tables(0).Rows(idx).Item("RMS_IZLAZ")) / (dsIzvjestaji.Tables(0).Rows(idx).Item("ART_PAKOVANJE"))))
+                    For idx2 = 2 To CInt(Math.Ceiling(CInt(dsIzvjestaji.Tables(0).Rows(idx).Item("RMS_ULAZ") + dsIzvjestaji.Tables(0).Rows(idx).Item("RMS_IZLAZ")) / (dsIzvjestaji.Tables(0).Rows(idx).Item("ART_PAKOVANJE"))))
                         dsIzvjestaji.Tables(0).ImportRow(dsIzvjestaji.Tables(0).Rows(idx))
                     Next
                 End If
@@ -161,11 +161,10 @@ Public Class RMLabeleReport3x8EUR2
         End If
         'kraj za pakovanja
 
-        If isKolicinske Then
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
 
-                ' Copies made for packages are already in the table, so with both flags each
-                ' package label is multiplied again by the quantity.
                 For idx = 0 To dsIzvjestaji.Tables(0).Rows.Count - 1
                     ' For VD 72 the count comes from RMS_ZAVISNI_NIV instead of the quantity.
                     If VD = 72 Then
