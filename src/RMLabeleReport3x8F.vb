@@ -126,8 +126,8 @@ Public Class RMLabeleReport3x8F
                     If myDS.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0 Then myDS.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
                     ' The loop starts at 2 because the original row is already the first label.
                     ' For example, ULAZ 12 + IZLAZ 0 with PAKOVANJE 4 gives 3 labels, which is 2
-                    ' copies added. The quotient is truncated to an Integer.
-                    For j As Integer = 2 To CInt(Fix(CInt(myDS.Tables(0).Rows(i).Item("RMS_ULAZ") + myDS.Tables(0).Rows(i).Item("RMS_IZLAZ")) / myDS.Tables(0).Rows(i).Item("ART_PAKOVANJE")))
+                    ' copies added. The quotient is rounded up to an Integer.
+                    For j As Integer = 2 To CInt(Math.Ceiling(CInt(myDS.Tables(0).Rows(i).Item("RMS_ULAZ") + myDS.Tables(0).Rows(i).Item("RMS_IZLAZ")) / myDS.Tables(0).Rows(i).Item("ART_PAKOVANJE")))
                         myDS.Tables(0).ImportRow(myDS.Tables(0).Rows(i))
                     Next
                 End If
@@ -135,9 +135,9 @@ Public Class RMLabeleReport3x8F
         End If
 
         ' Each loop reads the row count only once, so copies appended at the end are not expanded
-        ' again in the same loop. The package copies made above are expanded again here, so the
-        ' two modes multiply.
-        If isKolicinske Then
+        ' again in the same loop. When both flags are set for a document, the package pass alone decides the
+        ' number of labels.
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For i As Integer = 0 To myDS.Tables(0).Rows.Count - 1
                     ' For VD 72 the label count comes from RMS_ZAVISNI_NIV instead of the
