@@ -133,10 +133,10 @@ Public Class RMLabeleReport3x8K
                 If (ds1.Tables(0).Rows(i)("RMS_ULAZ") + ds1.Tables(0).Rows(i)("RMS_IZLAZ")) <> 0 Then
                     ' A package of zero would divide by zero, so it is treated as a single piece.
                     If ds1.Tables(0).Rows(i)("ART_PAKOVANJE") = 0 Then ds1.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
-                    ' Dividing with / gives a Double that is truncated to the Integer: quantity 12
-                    ' with package 5 gives 2.4, so 2 labels. The loop starts at 2 because the
+                    ' Dividing with / gives a Double that is rounded up to the Integer: quantity 12
+                    ' with package 5 gives 2.4, so 3 labels. The loop starts at 2 because the
                     ' existing row is the first label, so 1 or less adds none.
-                    Pakovanja = CInt(Fix(CInt(ds1.Tables(0).Rows(i)("RMS_ULAZ") + ds1.Tables(0).Rows(i)("RMS_IZLAZ")) / ds1.Tables(0).Rows(i)("ART_PAKOVANJE")))
+                    Pakovanja = CInt(Math.Ceiling(CInt(ds1.Tables(0).Rows(i)("RMS_ULAZ") + ds1.Tables(0).Rows(i)("RMS_IZLAZ")) / ds1.Tables(0).Rows(i)("ART_PAKOVANJE")))
                     For j = 2 To Pakovanja
                         ds1.Tables(0).ImportRow(ds1.Tables(0).Rows(i))
                     Next
@@ -144,9 +144,8 @@ Public Class RMLabeleReport3x8K
             Next
         End If
         'Ako je po kolicini
-        If isKolicinske Then
-            ' This runs after the package copies, and the loop bound includes them, so each
-            ' package copy is repeated by quantity too.
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 '###Po kolicini
                 Dim i As Integer, j As Integer
