@@ -131,14 +131,14 @@ Public Class RMLabeleReport3x8M
         End If
 
         ' One label per package: (RMS_ULAZ + RMS_IZLAZ) / ART_PAKOVANJE, with a package of 0
-        ' treated as 1. For example, 24 / 6 gives the row plus 3 copies. The quotient is truncated
-        ' to an Integer, so 10 / 4 = 2.5 gives 2.
+        ' treated as 1. For example, 24 / 6 gives the row plus 3 copies. The quotient is rounded up
+        ' to an Integer, so 10 / 4 = 2.5 gives 3.
         If isPaketi = True Then
             ' The loop bound is read once, so appended copies are not expanded again here.
             For i As Integer = 0 To dsIzvjestaji.Tables(0).Rows.Count - 1
                 If dsIzvjestaji.Tables(0).Rows(i).Item("RMS_ULAZ") + dsIzvjestaji.Tables(0).Rows(i).Item("RMS_IZLAZ") <> 0D Then
                     If dsIzvjestaji.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0D Then dsIzvjestaji.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
-                    Dim broj_in As Integer = CInt(Fix(CInt(dsIzvjestaji.Tables(0).Rows(i).Item("RMS_ULAZ") + dsIzvjestaji.Tables(0).Rows(i).Item("RMS_IZLAZ")) / dsIzvjestaji.Tables(0).Rows(i).Item("ART_PAKOVANJE")))
+                    Dim broj_in As Integer = CInt(Math.Ceiling(CInt(dsIzvjestaji.Tables(0).Rows(i).Item("RMS_ULAZ") + dsIzvjestaji.Tables(0).Rows(i).Item("RMS_IZLAZ")) / dsIzvjestaji.Tables(0).Rows(i).Item("ART_PAKOVANJE")))
                     For j = 2 To broj_in
                         dsIzvjestaji.Tables(0).ImportRow(dsIzvjestaji.Tables(0).Rows(i))
                     Next
@@ -146,9 +146,8 @@ Public Class RMLabeleReport3x8M
             Next
         End If
 
-        ' Runs after package copying, so when both options are set each package copy is multiplied
-        ' by quantity as well.
-        If isKolicinske = True Then
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske = True AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 Dim AsliBroj As Integer
                 For i As Integer = 0 To dsIzvjestaji.Tables(0).Rows.Count - 1
