@@ -139,14 +139,14 @@ Public Class RMLabeleReport3x8MX
           If d.Tables(0).Rows(t)("ART_PAKOVANJE") = 0D Then d.Tables(0).Rows(t)("ART_PAKOVANJE") = 1
           ' The original row already counts as one label, so copies start at 2. Example: 12 in
           ' plus out with a package of 4 gives copies for x = 2 and 3, three labels in all.
-          For x = 2 To CInt(Fix(CInt(d.Tables(0).Rows(t)("RMS_ULAZ") + d.Tables(0).Rows(t)("RMS_IZLAZ")) / d.Tables(0).Rows(t)("ART_PAKOVANJE")))
+          For x = 2 To CInt(Math.Ceiling(CInt(d.Tables(0).Rows(t)("RMS_ULAZ") + d.Tables(0).Rows(t)("RMS_IZLAZ")) / d.Tables(0).Rows(t)("ART_PAKOVANJE")))
             d.Tables(0).ImportRow(d.Tables(0).Rows(t))
           Next
         End If
       Next
     End If
 
-    If isKolicinske Then
+    If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
       If (DT Is Nothing) Then
         For t = 0 To d.Tables(0).Rows.Count - 1
 
