@@ -169,9 +169,9 @@ Public Class RMLabeleReport3x8MXCode
                     End If
 
                     Dim _Kolicina As Integer = DS.Tables(0).Rows(d)("RMS_ULAZ") + DS.Tables(0).Rows(d)("RMS_IZLAZ")
-                    ' The quotient is truncated to an Integer. For example, 10 / 4
-                    ' = 2.5 gives 2 labels, and 14 / 4 = 3.5 gives 3 labels.
-                    Dim _Pakovanje As Integer = CInt(Fix(_Kolicina / DS.Tables(0).Rows(d)("ART_PAKOVANJE")))
+                    ' The quotient is rounded up to an Integer. For example, 10 / 4
+                    ' = 2.5 gives 3 labels, and 14 / 4 = 3.5 gives 4 labels.
+                    Dim _Pakovanje As Integer = CInt(Math.Ceiling(_Kolicina / DS.Tables(0).Rows(d)("ART_PAKOVANJE")))
                     ' The existing row is the first label, so a count of 1 or less adds nothing.
                     For f = 2 To _Pakovanje
                         DS.Tables(0).ImportRow(DS.Tables(0).Rows(d))
@@ -181,9 +181,8 @@ Public Class RMLabeleReport3x8MXCode
         End If
 
         'Za ispis Kolicinski
-        If isKolicinske Then
-            ' When isPaketi is also set, this loop also visits the package copies, so the label
-            ' counts multiply.
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For d = 0 To DS.Tables(0).Rows.Count - 1
                     ' Document type 72 takes its label count from RMS_ZAVISNI_NIV instead of the
