@@ -190,7 +190,7 @@ Public Class RMLabeleReport3x8P2
 
                     ' A packaging of 0 counts as 1, which avoids division by zero.
                     If DSIzvj.Tables(0).Rows(i)("ART_PAKOVANJE") = 0D Then DSIzvj.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
-                    For j = 2 To CInt(Fix(CInt(DSIzvj.Tables(0).Rows(i)("RMS_ULAZ") + DSIzvj.Tables(0).Rows(i)("RMS_IZLAZ")) / DSIzvj.Tables(0).Rows(i)("ART_PAKOVANJE")))
+                    For j = 2 To CInt(Math.Ceiling(CInt(DSIzvj.Tables(0).Rows(i)("RMS_ULAZ") + DSIzvj.Tables(0).Rows(i)("RMS_IZLAZ")) / DSIzvj.Tables(0).Rows(i)("ART_PAKOVANJE")))
                         DSIzvj.Tables(0).ImportRow(DSIzvj.Tables(0).Rows(i))
                     Next
 
@@ -201,10 +201,9 @@ Public Class RMLabeleReport3x8P2
 
         ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
         '#Region "Kolicinske"
-        If isKolicinske Then
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
 
-            ' This runs after the package copies, so with both options set, every copy is
-            ' multiplied again.
             If DT Is Nothing Then
                 For i = 0 To DSIzvj.Tables(0).Rows.Count - 1
                     If VD = 72 Then
