@@ -138,18 +138,17 @@ Public Class RMLabeleReport3x8S
                 If ds1.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0 Then
                     ds1.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
                 End If
-                ' The quotient is truncated to Integer. For example, 25 in packs of
-                ' 10 gives 2.5, which becomes 2.
-                iZaIspis = CInt(Fix(CInt(ds1.Tables(0).Rows(i).Item("RMS_ULAZ") + ds1.Tables(0).Rows(i).Item("RMS_IZLAZ")) / (ds1.Tables(0).Rows(i).Item("ART_PAKOVANJE"))))
+                ' The quotient is rounded up to Integer. For example, 25 in packs of
+                ' 10 gives 2.5, which becomes 3.
+                iZaIspis = CInt(Math.Ceiling(CInt(ds1.Tables(0).Rows(i).Item("RMS_ULAZ") + ds1.Tables(0).Rows(i).Item("RMS_IZLAZ")) / (ds1.Tables(0).Rows(i).Item("ART_PAKOVANJE"))))
                 For ii As Integer = 2 To iZaIspis
                     ds1.Tables(0).ImportRow(ds1.Tables(0).Rows(i))
                 Next
             Next
         End If
 
-        ' If isPaketi is also set, this loop starts from the rows already multiplied above, so
-        ' those copies are repeated again.
-        If isKolicinske = True Then
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske = True AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For i As Integer = 0 To ds1.Tables(0).Rows.Count - 1 Step 1
                     ' For document type 72, the label count comes from RMS_ZAVISNI_NIV instead of
