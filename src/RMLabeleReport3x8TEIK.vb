@@ -158,8 +158,8 @@ Public Class RMLabeleReport3x8TEIK
         Next
 
 
-        ' Each label covers one package. Package size 0 is treated as 1. The quotient is truncated
-        ' on assignment, so 25/10 gives 2 and 35/10 gives 3. The loop from 2 adds n-1
+        ' Each label covers one package. Package size 0 is treated as 1. The quotient is rounded
+        ' up, so 25/10 gives 3 and 35/10 gives 4. The loop from 2 adds n-1
         ' copies beside the original. The For bound is read once, so new copies are not expanded
         ' again here.
         If isPaketi Then
@@ -168,7 +168,7 @@ Public Class RMLabeleReport3x8TEIK
                     If ds.Tables(0).Rows(i)("ART_PAKOVANJE") = 0 Then
                         ds.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
                     End If
-                    Dim brKolicina As Integer = CInt(Fix(CInt(ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ")) / ds.Tables(0).Rows(i)("ART_PAKOVANJE")))
+                    Dim brKolicina As Integer = CInt(Math.Ceiling(CInt(ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ")) / ds.Tables(0).Rows(i)("ART_PAKOVANJE")))
                     For j = 2 To brKolicina
                         ds.Tables(0).ImportRow(ds.Tables(0).Rows(i))
                     Next
@@ -176,9 +176,8 @@ Public Class RMLabeleReport3x8TEIK
             Next
         End If
 
-        ' This loop counts rows again, including any package copies added above, so setting both
-        ' flags multiplies the copies.
-        If isKolicinske Then
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             Dim brKolicina As Integer
             If (DT Is Nothing) Then
                 For i = 0 To ds.Tables(0).Rows.Count - 1
