@@ -153,8 +153,8 @@ Public Class RMLabeleReport3x9
         '**********************************************************************
         If isPaketi = True Then
             ' Rows.Count is read once when the loop starts, so copies appended here are not
-            ' multiplied again in this pass. The quantity pass below re-reads the count, so it
-            ' does repeat these copies.
+            ' multiplied again in this pass. With both flags set for a document the quantity pass below
+            ' does not run.
             For i = 0 To ds.Tables(0).Rows.Count - 1
                 ' The count is (RMS_ULAZ + RMS_IZLAZ) / ART_PAKOVANJE, and the loop starts at 2
                 ' because the existing row is already one label. For example, 24 received with a
@@ -162,7 +162,7 @@ Public Class RMLabeleReport3x9
                 ' division cannot fail.
                 If NullToNula(ds.Tables(0).Rows(i)("RMS_ULAZ")) + NullToNula(ds.Tables(0).Rows(i)("RMS_IZLAZ")) <> 0D Then
                     If ds.Tables(0).Rows(i)("ART_PAKOVANJE") = 0D Then ds.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
-                    For j = 2 To CInt(ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ")) / ds.Tables(0).Rows(i)("ART_PAKOVANJE")
+                    For j = 2 To CInt(Math.Ceiling(CInt(ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ")) / ds.Tables(0).Rows(i)("ART_PAKOVANJE")))
                         ds.Tables(0).ImportRow(ds.Tables(0).Rows(i))
                     Next
                 End If
@@ -171,7 +171,7 @@ Public Class RMLabeleReport3x9
         End If
 
 
-        If isKolicinske = True Then
+        If isKolicinske = True AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For i = 0 To ds.Tables(0).Rows.Count - 1
                     ' For document type 72, the label count comes from RMS_ZAVISNI_NIV instead of
