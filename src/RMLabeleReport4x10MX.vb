@@ -129,10 +129,10 @@ Public Class RMLabeleReport4x10MX
             For i = 0 To DS.Tables(0).Rows.Count - 1
                 If DS.Tables(0).Rows(i).Item("RMS_ULAZ") + DS.Tables(0).Rows(i).Item("RMS_IZLAZ") <> 0D Then
                     If DS.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0D Then DS.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
-                    ' Labels per row equal quantity over package size, rounded by CInt. Example:
+                    ' Labels per row equal quantity over package size, rounded up. Example:
                     ' in 20 + out 4 with package 6 gives 24 / 6 = 4 labels; a zero package size is
                     ' treated as 1.
-                    Dim N As Integer = CInt((CInt(DS.Tables(0).Rows(i).Item("RMS_ULAZ") + DS.Tables(0).Rows(i).Item("RMS_IZLAZ"))) / DS.Tables(0).Rows(i).Item("ART_PAKOVANJE"))
+                    Dim N As Integer = CInt(Math.Ceiling((CInt(DS.Tables(0).Rows(i).Item("RMS_ULAZ") + DS.Tables(0).Rows(i).Item("RMS_IZLAZ"))) / DS.Tables(0).Rows(i).Item("ART_PAKOVANJE")))
                     ' The original row is the first label, so a count of 1 or less adds no copies.
                     For j = 2 To N
                         DS.Tables(0).ImportRow(DS.Tables(0).Rows(i))
@@ -140,7 +140,7 @@ Public Class RMLabeleReport4x10MX
                 End If
             Next
         End If ' Ako je "Samo kolicinske"
-        If isKolicinske Then
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
 
             If DT Is Nothing Then
                 For i = 0 To DS.Tables(0).Rows.Count - 1
