@@ -128,15 +128,15 @@ Public Class RMLabeleReport4x10U
 
         If isPaketi Then
             ' A VB For bound is read once, so copies appended by ImportRow are not expanded again
-            ' here. With both flags set, the quantity step below expands these copies too.
+            ' here. With both flags set for a document, the quantity step below does not run.
             For i As Integer = 0 To DS.Tables(0).Rows.Count - 1
                 If (DS.Tables(0).Rows(i).Item("RMS_ULAZ") + DS.Tables(0).Rows(i).Item("RMS_IZLAZ")) <> 0D Then
                     If DS.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0D Then DS.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
 
-                    ' CInt rounds half to even: a quantity of 25 with package 10 gives 2.5, which
-                    ' becomes 2 labels. Quantity 12 with package 5 gives 2.4, which also becomes
-                    ' 2.
-                    Dim BrojPretvornica As Integer = CInt(CInt(DS.Tables(0).Rows(i).Item("RMS_ULAZ") + DS.Tables(0).Rows(i).Item("RMS_IZLAZ")) / DS.Tables(0).Rows(i).Item("ART_PAKOVANJE"))
+                    ' The quotient is rounded up: a quantity of 25 with package 10 gives 2.5, which
+                    ' becomes 3 labels. Quantity 12 with package 5 gives 2.4, which also becomes
+                    ' 3.
+                    Dim BrojPretvornica As Integer = CInt(Math.Ceiling(CInt(DS.Tables(0).Rows(i).Item("RMS_ULAZ") + DS.Tables(0).Rows(i).Item("RMS_IZLAZ")) / DS.Tables(0).Rows(i).Item("ART_PAKOVANJE")))
 
                     ' Starting at 2 counts the original row as the first label. A count of 0, 1 or
                     ' a negative value adds no copies.
@@ -147,7 +147,7 @@ Public Class RMLabeleReport4x10U
             Next
         End If
 
-        If isKolicinske Then
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For i As Integer = 0 To DS.Tables(0).Rows.Count - 1
 
