@@ -148,14 +148,14 @@ Public Class RMLabeleReport4x6T
 
 
         ' Prints one label per package: an inflow of 24 with package 6 gives the row plus 3
-        ' copies. Converting to Integer rounds ties to even, so 10 / 4 = 2.5 gives 2.
+        ' copies. The quotient is rounded up, so 10 / 4 = 2.5 gives 3.
         If isPaketi = True Then
             Dim i, j As Integer
             ' The loop end is read once, so appended copies are not visited again.
             For i = 0 To DS.Tables(0).Rows.Count - 1
                 If DS.Tables(0).Rows(i)("RMS_ULAZ") + DS.Tables(0).Rows(i)("RMS_IZLAZ") <> 0D Then
                     If DS.Tables(0).Rows(i)("ART_PAKOVANJE") = 0D Then DS.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
-                    Dim Pak As Integer = CInt(DS.Tables(0).Rows(i)("RMS_ULAZ") + DS.Tables(0).Rows(i)("RMS_IZLAZ")) / DS.Tables(0).Rows(i)("ART_PAKOVANJE")
+                    Dim Pak As Integer = CInt(Math.Ceiling(CInt(DS.Tables(0).Rows(i)("RMS_ULAZ") + DS.Tables(0).Rows(i)("RMS_IZLAZ")) / DS.Tables(0).Rows(i)("ART_PAKOVANJE")))
 
                     For j = 2 To Pak
                         DS.Tables(0).ImportRow(DS.Tables(0).Rows(i))
@@ -164,7 +164,7 @@ Public Class RMLabeleReport4x6T
             Next
         End If
 
-        If isKolicinske = True Then
+        If isKolicinske = True AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
 
 
             Dim i, j, m As Integer
