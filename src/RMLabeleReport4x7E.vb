@@ -150,7 +150,7 @@ Public Class RMLabeleReport4x7E
             For i As Integer = 0 To DS_Local.Tables(0).Rows.Count - 1
                 If DS_Local.Tables(0).Rows(i)("RMS_ULAZ") + DS_Local.Tables(0).Rows(i)("RMS_IZLAZ") <> 0 Then
                     If DS_Local.Tables(0).Rows(i)("ART_PAKOVANJE") = 0 Then DS_Local.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
-                    For j As Integer = 2 To CInt(DS_Local.Tables(0).Rows(i)("RMS_ULAZ") + DS_Local.Tables(0).Rows(i)("RMS_IZLAZ")) / DS_Local.Tables(0).Rows(i)("ART_PAKOVANJE")
+                    For j As Integer = 2 To CInt(Math.Ceiling(CInt(DS_Local.Tables(0).Rows(i)("RMS_ULAZ") + DS_Local.Tables(0).Rows(i)("RMS_IZLAZ")) / DS_Local.Tables(0).Rows(i)("ART_PAKOVANJE")))
                         DS_Local.Tables(0).ImportRow(DS_Local.Tables(0).Rows(i))
                     Next
                 End If
@@ -160,7 +160,7 @@ Public Class RMLabeleReport4x7E
         '******************************
         'SLUČAJ DA NIJE ŽELI ReportOptions.isKolicinske
         '******************************
-        If isKolicinske Then
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For i As Integer = 0 To DS_Local.Tables(0).Rows.Count - 1
                     ' With VD 72 the count comes from RMS_ZAVISNI_NIV instead of the quantity
