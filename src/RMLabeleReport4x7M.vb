@@ -91,18 +91,17 @@ Public Class RMLabeleReport4x7M
                     ' Setting a zero package size to 1 keeps the division below from failing.
                     If ds.Tables(0).Rows(i)("ART_PAKOVANJE") = 0.0D Then ds.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
                     ' The original row is the first label, so only N-1 copies are added. The
-                    ' quotient is rounded to Int32 with banker's rounding. For example, 12 / 6
-                    ' gives 2 labels, and 10 / 4 = 2.5 also gives 2.
-                    For j = 2 To CType(CType(ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ"), Int32) / ds.Tables(0).Rows(i)("ART_PAKOVANJE"), Int32)
+                    ' quotient is rounded up. For example, 12 / 6 gives 2 labels, and 10 / 4 = 2.5
+                    ' gives 3.
+                    For j = 2 To CType(Math.Ceiling(CType(ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ"), Int32) / ds.Tables(0).Rows(i)("ART_PAKOVANJE")), Int32)
                         ds.Tables(0).ImportRow(ds.Tables(0).Rows(i))
                     Next
                 End If
             Next
         End If
 
-        ' This step runs after the package step, so when both flags are set, the package copies
-        ' are multiplied here too.
-        If isKolicinske Then
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For i = 0 To ds.Tables(0).Rows.Count - 1
                     ' For this document kind the label count comes from RMS_ZAVISNI_NIV instead of
