@@ -112,10 +112,9 @@ Public Class RMLabeleReport4x8
             For i As Integer = 0 To Izvjestaj1.Tables(0).Rows.Count - 1
                 If Izvjestaj1.Tables(0).Rows(i)("RMS_ULAZ") + Izvjestaj1.Tables(0).Rows(i)("RMS_IZLAZ") <> 0D Then
                     If Izvjestaj1.Tables(0).Rows(i)("ART_PAKOVANJE") = 0D Then Izvjestaj1.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
-                    ' The label count is the quantity over the package size, rounded by CInt to
-                    ' the nearest even value on ties. For example, 10 / 4 = 2.5 gives 2 labels,
-                    ' meaning the row plus one copy.
-                    Dim x As Integer = CInt(CInt(Izvjestaj1.Tables(0).Rows(i)("RMS_ULAZ") + Izvjestaj1.Tables(0).Rows(i)("RMS_IZLAZ")) / Izvjestaj1.Tables(0).Rows(i)("ART_PAKOVANJE"))
+                    ' The label count is the quantity over the package size, rounded up. For
+                    ' example, 10 / 4 = 2.5 gives 3 labels, meaning the row plus two copies.
+                    Dim x As Integer = CInt(Math.Ceiling(CInt(Izvjestaj1.Tables(0).Rows(i)("RMS_ULAZ") + Izvjestaj1.Tables(0).Rows(i)("RMS_IZLAZ")) / Izvjestaj1.Tables(0).Rows(i)("ART_PAKOVANJE")))
                     For p As Integer = 2 To x
                         Izvjestaj1.Tables(0).ImportRow(Izvjestaj1.Tables(0).Rows(i))
                     Next
@@ -124,7 +123,7 @@ Public Class RMLabeleReport4x8
         End If
 
         ' kolicinske
-        If isKolicinske Then
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For i As Integer = 0 To Izvjestaj1.Tables(0).Rows.Count - 1
                     If VD = 72 Then
