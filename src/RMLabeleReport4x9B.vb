@@ -461,17 +461,17 @@ Public Class RMLabeleReport4x9B
                     If ds.Tables(0).Rows(i)("ART_PAKOVANJE") = 0D Then
                         ds.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
                     End If
-                    ' Only the sum is rounded by CInt; the division stays fractional. Example: 12
-                    ' in, package 5 gives 12 / 5 = 2.4, so one copy is made, giving 2 labels.
-                    For j = 2 To CInt(ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ")) / ds.Tables(0).Rows(i)("ART_PAKOVANJE")
+                    ' Only the sum is rounded by CInt; the quotient is rounded up. Example: 12
+                    ' in, package 5 gives 12 / 5 = 2.4, so two copies are made, giving 3 labels.
+                    For j = 2 To CInt(Math.Ceiling(CInt(ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ")) / ds.Tables(0).Rows(i)("ART_PAKOVANJE")))
                         ds.Tables(0).ImportRow(ds.Tables(0).Rows(i))
                     Next
                 End If
             Next
         End If
 
-        ' When isPaketi is also set, the package copies made above are multiplied again here.
-        If isKolicinske Then
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For i = 0 To ds.Tables(0).Rows.Count - 1
                     ' For VD 72 the count comes from RMS_ZAVISNI_NIV instead of ULAZ + IZLAZ.
