@@ -145,7 +145,7 @@ Public Class RMLabeleReport4x9B2
                     If Izvjestaji.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0D Then Izvjestaji.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
                     ' Labels per row are quantity divided by package, for example 24 / 6 = 4: the
                     ' row itself plus 3 copies. A result of 1 or less adds no copies.
-                    Dim Pak As Integer = CInt(Izvjestaji.Tables(0).Rows(i).Item("RMS_ULAZ") + Izvjestaji.Tables(0).Rows(i).Item("RMS_IZLAZ")) / Izvjestaji.Tables(0).Rows(i).Item("ART_PAKOVANJE")
+                    Dim Pak As Integer = CInt(Math.Ceiling(CInt(Izvjestaji.Tables(0).Rows(i).Item("RMS_ULAZ") + Izvjestaji.Tables(0).Rows(i).Item("RMS_IZLAZ")) / Izvjestaji.Tables(0).Rows(i).Item("ART_PAKOVANJE")))
 
                     For K = 2 To Pak
                         Izvjestaji.Tables(0).ImportRow(Izvjestaji.Tables(0).Rows(i))
@@ -154,7 +154,7 @@ Public Class RMLabeleReport4x9B2
             Next
         End If
 
-        If isKolicinske Then
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For i = 0 To Izvjestaji.Tables(0).Rows.Count - 1
                     ' Document type 72 takes the label count from RMS_ZAVISNI_NIV instead of the
