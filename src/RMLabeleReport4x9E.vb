@@ -153,7 +153,7 @@ Public Class RMLabeleReport4x9E
         End If
 
         ' One label per package. The original row counts as the first, so copies start at 2. For
-        ' example, quantity 25 and package 6 give CInt(25 / 6) = 4 labels. A zero package is set
+        ' example, quantity 25 and package 6 give 25 / 6 rounded up, 5 labels. A zero package is set
         ' to 1 first, so the division cannot fail.
         If isPaketi Then
 
@@ -167,7 +167,7 @@ Public Class RMLabeleReport4x9E
                         ds.Tables(0).Rows(I)!ART_PAKOVANJE = 1
                     End If
 
-                    For J As Integer = 2 To CInt(CInt(ds.Tables(0).Rows(I)!RMS_ULAZ + ds.Tables(0).Rows(I)!RMS_IZLAZ) / ds.Tables(0).Rows(I)!ART_PAKOVANJE)
+                    For J As Integer = 2 To CInt(Math.Ceiling(CInt(ds.Tables(0).Rows(I)!RMS_ULAZ + ds.Tables(0).Rows(I)!RMS_IZLAZ) / ds.Tables(0).Rows(I)!ART_PAKOVANJE))
                         ds.Tables(0).ImportRow(ds.Tables(0).Rows(I))
                     Next
 
@@ -175,7 +175,7 @@ Public Class RMLabeleReport4x9E
             Next
         End If
 
-        If isKolicinske Then
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
 
             'Dodavanje 2..n za broj traženih artikala
             If DT Is Nothing Then
