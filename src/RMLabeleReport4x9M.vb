@@ -141,9 +141,9 @@ Public Class RMLabeleReport4x9M
                     If pDataSet.Tables(0).Rows(I).Item("ART_PAKOVANJE") = 0D Then pDataSet.Tables(0).Rows(I).Item("ART_PAKOVANJE") = 1
 
                     ' The original row is the first label, so copies start at 2. For example,
-                    ' ULAZ+IZLAZ = 24 and ART_PAKOVANJE = 6 gives 4 labels. CInt rounds half to
-                    ' even, so 10 / 4 = 2.5 gives 2 labels.
-                    For J = 2 To CInt(CInt(pDataSet.Tables(0).Rows(I).Item("RMS_ULAZ") + pDataSet.Tables(0).Rows(I).Item("RMS_IZLAZ")) / pDataSet.Tables(0).Rows(I).Item("ART_PAKOVANJE"))
+                    ' ULAZ+IZLAZ = 24 and ART_PAKOVANJE = 6 gives 4 labels. The quotient is rounded
+                    ' up, so 10 / 4 = 2.5 gives 3 labels.
+                    For J = 2 To CInt(Math.Ceiling(CInt(pDataSet.Tables(0).Rows(I).Item("RMS_ULAZ") + pDataSet.Tables(0).Rows(I).Item("RMS_IZLAZ")) / pDataSet.Tables(0).Rows(I).Item("ART_PAKOVANJE")))
                         pDataSet.Tables(0).ImportRow(pDataSet.Tables(0).Rows(I))
                     Next J
                 End If
@@ -152,7 +152,7 @@ Public Class RMLabeleReport4x9M
 
 
         '############## definisanje kolicina ################################
-        If isKolicinske Then
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then ' standardan izvjestaj
                 For I = 0 To pDataSet.Tables(0).Rows.Count - 1
                     ' For VD 72 the label count comes from RMS_ZAVISNI_NIV instead of ULAZ+IZLAZ.
