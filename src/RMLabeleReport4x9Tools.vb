@@ -116,10 +116,9 @@ Public Class RMLabeleReport4x9Tools
                 If ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ") <> 0 Then
                     If ds.Tables(0).Rows(i)("ART_PAKOVANJE") = 0 Then ds.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
                     ukupno = ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ")
-                    ' Dividing gives a Double, and storing it in an Integer rounds to even. With 5
-                    ' units and a package of 2 that is 2.5, so 2 labels; with 7 units it is 3.5,
-                    ' so 4 labels.
-                    Dim zzz As Integer = CInt(ukupno) / ds.Tables(0).Rows(i)("ART_PAKOVANJE")
+                    ' Dividing gives a Double, which is rounded up. With 5 units and a package of 2
+                    ' that is 2.5, so 3 labels; with 7 units it is 3.5, so 4 labels.
+                    Dim zzz As Integer = CInt(Math.Ceiling(CInt(ukupno) / ds.Tables(0).Rows(i)("ART_PAKOVANJE")))
                     ' The original row is the first label, so counting starts at 2. A count of 1
                     ' or less adds nothing.
                     For j As Integer = 2 To zzz Step 1
@@ -130,10 +129,8 @@ Public Class RMLabeleReport4x9Tools
         End If
 
         'USKLADI KOLICINSKE
-        If isKolicinske Then
-            ' This loop's bound does include copies made for packages, so with both options set
-            ' each package copy is multiplied again. With 6 units in packages of 2 that is 3 rows,
-            ' each raised to 6, for 18 labels.
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For i As Integer = 0 To ds.Tables(0).Rows.Count - 1
                     If VD = 72 Then
