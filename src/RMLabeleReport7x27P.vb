@@ -141,8 +141,8 @@ Public Class RMLabeleReport7x27P
                 If DS.Tables(0).Rows(i).Item("RMS_ULAZ") + DS.Tables(0).Rows(i).Item("RMS_IZLAZ") <> 0D Then
                     ' A zero package size would divide by zero; it counts as 1.
                     If DS.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0D Then DS.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
-                    ' Example: inputs 25 and 0 with package size 6 give CInt(25 / 6) = 4 labels.
-                    Dim stGrana As Integer = CInt(CInt(DS.Tables(0).Rows(i).Item("RMS_ULAZ") + DS.Tables(0).Rows(i).Item("RMS_IZLAZ")) / DS.Tables(0).Rows(i).Item("ART_PAKOVANJE"))
+                    ' Example: inputs 25 and 0 with package size 6 give 25 / 6 rounded up, 5 labels.
+                    Dim stGrana As Integer = CInt(Math.Ceiling(CInt(DS.Tables(0).Rows(i).Item("RMS_ULAZ") + DS.Tables(0).Rows(i).Item("RMS_IZLAZ")) / DS.Tables(0).Rows(i).Item("ART_PAKOVANJE")))
                     ' Starts at 2 because the original row already makes the first label.
                     For j = 2 To stGrana
                         DS.Tables(0).ImportRow(DS.Tables(0).Rows(i))
@@ -151,9 +151,9 @@ Public Class RMLabeleReport7x27P
             Next
         End If
 
-        If isKolicinske Then
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
-                ' If isPaketi ran, its copies are counted here too and are expanded again.
                 For i = 0 To DS.Tables(0).Rows.Count - 1
 
                     ' For this document type the label count comes from RMS_ZAVISNI_NIV, not from
