@@ -261,9 +261,9 @@ Public Class RMLabeleReportA4HTML
                             ds.Tables(0).Rows(_i)("ART_PAKOVANJE") = 1
                         End If
                         ' The row itself is one label, so copies start at 2. The division is
-                        ' floating point and the bound is rounded to Integer. For example, in 12 +
-                        ' out 0 with a package of 5 gives 2.4, so 2 labels.
-                        For _j = 2 To CInt(ds.Tables(0).Rows(_i)("RMS_ULAZ") + ds.Tables(0).Rows(_i)("RMS_IZLAZ")) / ds.Tables(0).Rows(_i)("ART_PAKOVANJE")
+                        ' floating point and the bound is rounded up. For example, in 12 +
+                        ' out 0 with a package of 5 gives 2.4, so 3 labels.
+                        For _j = 2 To CInt(Math.Ceiling(CInt(ds.Tables(0).Rows(_i)("RMS_ULAZ") + ds.Tables(0).Rows(_i)("RMS_IZLAZ")) / ds.Tables(0).Rows(_i)("ART_PAKOVANJE")))
                             ds.Tables(0).ImportRow(ds.Tables(0).Rows(_i))
                         Next
                     End If
@@ -275,10 +275,10 @@ Public Class RMLabeleReportA4HTML
                             If ds.Tables(0).Rows(_i)("ART_PAKOVANJE") = 0D Then
                                 ds.Tables(0).Rows(_i)("ART_PAKOVANJE") = 1
                             End If
-                            ' Banker's rounding applies on assignment: KOL 10 with a package of 4
-                            ' gives 2.5, so 2 labels. Duplicate codes in DT each add their own
+                            ' The quotient is rounded up: KOL 10 with a package of 4
+                            ' gives 2.5, so 3 labels. Duplicate codes in DT each add their own
                             ' copies.
-                            Dim _brPak As Integer = DT.Rows(_j)("KOL") / ds.Tables(0).Rows(_i)("ART_PAKOVANJE")
+                            Dim _brPak As Integer = CInt(Math.Ceiling(DT.Rows(_j)("KOL") / ds.Tables(0).Rows(_i)("ART_PAKOVANJE")))
                             For _k = 2 To _brPak
                                 ds.Tables(0).ImportRow(ds.Tables(0).Rows(_i))
                             Next
@@ -290,9 +290,8 @@ Public Class RMLabeleReportA4HTML
         '-----------------------------------------------------------------------------------------
         ' QuantityPrint
         '-----------------------------------------------------------------------------------------
-        If isKolicinske Then
-            ' This runs after the package step over every row, including the package copies. With
-            ' both flags set, the counts multiply.
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For _i = 0 To ds.Tables(0).Rows.Count - 1
                     If VD = 72 Then
