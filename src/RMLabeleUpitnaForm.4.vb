@@ -303,10 +303,10 @@ Partial Public Class RMLabeleUpitnaForm
                     ' A package size of zero is treated as 1 so that the division below cannot
                     ' fail.
                     If DS.Tables(0).Rows(n).Item("ART_PAKOVANJE") = 0D Then DS.Tables(0).Rows(n).Item("ART_PAKOVANJE") = 1
-                    ' The sum is made whole before dividing, and the quotient is rounded to the
-                    ' nearest integer with ties to even. For example, 24 in a package of 6 gives 4
-                    ' labels, and 10 in a package of 4 gives 2.5, which becomes 2 labels.
-                    Dim imax As Integer = CInt(DS.Tables(0).Rows(n).Item("RMS_ULAZ") + DS.Tables(0).Rows(n).Item("RMS_IZLAZ")) / DS.Tables(0).Rows(n).Item("ART_PAKOVANJE")
+                    ' The sum is made whole before dividing, and the quotient is rounded up. For
+                    ' example, 24 in a package of 6 gives 4 labels, and 10 in a package of 4 gives
+                    ' 2.5, which becomes 3 labels.
+                    Dim imax As Integer = CInt(Math.Ceiling(CInt(DS.Tables(0).Rows(n).Item("RMS_ULAZ") + DS.Tables(0).Rows(n).Item("RMS_IZLAZ")) / DS.Tables(0).Rows(n).Item("ART_PAKOVANJE")))
                     Dim i As Integer
                     ' The original row is label 1, so only imax - 1 copies are added. An imax of 1
                     ' or less adds none.
@@ -317,12 +317,11 @@ Partial Public Class RMLabeleUpitnaForm
             Next n
         End If
 
-        If isKolicinske Then
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
 
             If DT Is Nothing Then
                 Dim n As Integer
-                ' When package copies were added above, this loop runs over them too, so the label
-                ' counts multiply.
                 For n = 0 To DS.Tables(0).Rows.Count - 1
                     ' For this document type the copy count comes from RMS_ZAVISNI_NIV instead of
                     ' the quantity in plus out.
