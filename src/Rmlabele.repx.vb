@@ -126,10 +126,9 @@ Public Class RMLabeleReport4x9BD
                 If ds.Tables(0).Rows(i).Item("RMS_ULAZ") + ds.Tables(0).Rows(i).Item("RMS_IZLAZ") <> 0D Then
                     ' A zero package would divide by zero below, so it is treated as one.
                     If ds.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0D Then ds.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
-                    ' The / division gives a Double that is rounded to nearest even on assignment
-                    ' to Integer: 10 units in packs of 4 give 2.5, so 2 labels; 14 in packs of 4
-                    ' give 3.5, so 4.
-                    iKoliko = CInt(ds.Tables(0).Rows(i).Item("RMS_ULAZ") + ds.Tables(0).Rows(i).Item("RMS_IZLAZ")) / ds.Tables(0).Rows(i).Item("ART_PAKOVANJE")
+                    ' The / division gives a Double that is rounded up: 10 units in packs of 4
+                    ' give 2.5, so 3 labels; 14 in packs of 4 give 3.5, so 4.
+                    iKoliko = CInt(Math.Ceiling(CInt(ds.Tables(0).Rows(i).Item("RMS_ULAZ") + ds.Tables(0).Rows(i).Item("RMS_IZLAZ")) / ds.Tables(0).Rows(i).Item("ART_PAKOVANJE")))
                     ' Counting from 2 because the row itself is the first label. The loop bound is
                     ' read once, so appended copies are never revisited here.
                     For j = 2 To iKoliko
@@ -138,9 +137,8 @@ Public Class RMLabeleReport4x9BD
                 End If
             Next
         End If
-        ' When isPaketi is also set, this pass runs over the package copies too, so each copy is
-        ' multiplied again.
-        If isKolicinske Then
+        ' When both flags are set for a document, the package pass alone decides the number of labels.
+        If isKolicinske AndAlso Not (isPaketi AndAlso DT Is Nothing) Then
             If DT Is Nothing Then
                 For i = 0 To ds.Tables(0).Rows.Count - 1
                     ' For this document type the label count comes from RMS_ZAVISNI_NIV instead of
