@@ -448,4 +448,35 @@ Public Class JobsIspisTests
         Assert.Equal(1, r.Pages.Count)
     End Sub
 
+    ' The 3x13 labels of a receipt's line of 10 of A1, packed by 4 (RMLabeleUpitnaForm's "paketi"): a label a package, the
+    ' part-filled third too, so 3; with the quantity labels asked as well the package labels alone print, still 3. A list
+    ' (no document, so no quantities to pack) keeps its quantity labels with both asked: 2 of A1.
+    <Fact>
+    Public Sub PackageLabelsGiveOneLabelAPackage()
+        Dim folder = JobsAlatiTests.Podaci()
+        Dim robno As New DataSet("Robno")
+        Dim zag = robno.Tables.Add("tblRMZag")
+        zag.Columns.Add("RMZ_ID", GetType(Integer)) : zag.Columns.Add("RMZ_VD", GetType(Integer)) : zag.Columns.Add("RMZ_SKLADISTE", GetType(Integer)) : zag.Columns.Add("RMZ_DOK") : zag.Columns.Add("RMZ_TKM")
+        zag.Rows.Add(1, 11, 1, "P-1", " ")
+        Dim sta = robno.Tables.Add("tblRMSta")
+        sta.Columns.Add("RMS_ID", GetType(Integer)) : sta.Columns.Add("RMZ_ID", GetType(Integer)) : sta.Columns.Add("RMS_SIFRA") : sta.Columns.Add("RMS_UNESENIBARKOD")
+        For Each k In {"RMS_ULAZ", "RMS_IZLAZ", "RMS_VPC", "RMS_MPC", "RMS_ZAVISNI_NIV"}
+            sta.Columns.Add(k, GetType(Decimal))
+        Next
+        sta.Rows.Add(1, 1, "A1", "", 10D, 0D, 10D, 11.7D, 0D)
+        robno.WriteXml(Path.Combine(folder, "Robno.xml"), XmlWriteMode.WriteSchema)
+        Dim artikli As New DataSet("Artikli")
+        Dim art = artikli.Tables.Add("tblArtikli")
+        art.Columns.Add("ART_SIFRA") : art.Columns.Add("ART_NAZIV") : art.Columns.Add("ART_JM") : art.Columns.Add("ART_PAKOVANJE", GetType(Decimal))
+        art.Rows.Add("A1", "Mlijeko", "l", 4D)
+        artikli.WriteXml(Path.Combine(folder, "Artikli.xml"), XmlWriteMode.WriteSchema)
+        Pokreni(folder)
+        Assert.Equal(3, New RMLabeleReport3x13(1, 1, "", False, True).RmIzvjestaji1.Tables("RobnoTablica").Rows.Count)
+        Assert.Equal(3, New RMLabeleReport3x13(1, 1, "", True, True).RmIzvjestaji1.Tables("RobnoTablica").Rows.Count)
+        Dim dt As New DataTable
+        dt.Columns.Add("SKC_SIFRA") : dt.Columns.Add("PLU", GetType(Integer)) : dt.Columns.Add("KOL", GetType(Integer))
+        dt.Rows.Add("A1", 1, 2)
+        Assert.Equal(2, New RMLabeleReport3x13(0, 1, "", True, True, dt, 1S).RmIzvjestaji1.Tables("RobnoTablica").Rows.Count)
+    End Sub
+
 End Class
