@@ -112,7 +112,7 @@ Public Class RMLabeleReport12x5A
             For i = 0 To DT.Rows.Count - 1
                 imaArtikal = False
                 For poz = 0 To ds.Tables(0).Rows.Count - 1
-                    If DT.Rows(i).Item("PLU") = NullToNula(ds.Tables(0).Rows(poz)("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i).Item("SKC_SIFRA") = ds.Tables(0).Rows(poz)("RMS_SIFRA") Then
                         imaArtikal = True
                         Exit For
                     End If
