@@ -114,13 +114,13 @@ Public Class RMLabeleReport12x5DD
         If Not DT Is Nothing Then
             Dim flag As Boolean
             Dim KljucCache(1) As Object
-            ' DT rows whose PLU matches no returned row are added from the cache, keyed by (Sklad,
+            ' DT rows whose code matches no returned row are added from the cache, keyed by (Sklad,
             ' SKC_SIFRA). They get blank text and package 1. Rows missing from the cache are
             ' dropped.
             For i = 0 To DT.Rows.Count - 1
                 flag = False
                 For j = 0 To dsSet1.Tables(0).Rows.Count - 1
-                    If DT.Rows(i)("PLU") = NullToNula(dsSet1.Tables(0).Rows(j)("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i)("SKC_SIFRA") = dsSet1.Tables(0).Rows(j)("RMS_SIFRA") Then
                         flag = True
                         Exit For
                     End If
