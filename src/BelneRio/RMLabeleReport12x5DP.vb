@@ -12,7 +12,7 @@ Public Class RMLabeleReport12x5DP
 
     ''' <summary>
     ''' Builds the label table. Rows come from the service by document id, or from DT when it is
-    ''' given. Barcodes, prices, missing PLU rows, repeats and the year are then filled in before
+    ''' given. Barcodes, prices, missing rows, repeats and the year are then filled in before
     ''' the table is bound.
     ''' </summary>
     Public Sub New(ByVal RMZ_ID As Integer, ByVal VS As Short, ByVal Sort As String, ByVal isKolicinske As Boolean, ByVal isPaketi As Boolean, Optional ByVal DT As DataTable = Nothing, Optional Sklad As Short = 0, Optional PozivIzPomDok As Boolean = False, Optional ByVal TipProizvoda As String = "Tip proizvoda: Sadržan u nazivu.", Optional ByVal VD As Short = 0, Optional ByVal KaoMPC As Boolean = False)
@@ -120,7 +120,7 @@ Public Class RMLabeleReport12x5DP
         End Select
 
         '-------------------------------------------------------
-        'dodavanje onini koji ne postoje zbog POS_PLU
+        'dodavanje onini koji ne postoje po sifri
         '-------------------------------------------------------
         If DT IsNot Nothing Then
             Dim blnPostoji As Boolean = False
@@ -128,7 +128,7 @@ Public Class RMLabeleReport12x5DP
             For i = 0 To DT.Rows.Count - 1
                 blnPostoji = False
                 For j = 0 To ds.Tables(0).Rows.Count - 1
-                    If DT.Rows(i)("PLU") = NullToNula(ds.Tables(0).Rows(j)("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i)("SKC_SIFRA") = ds.Tables(0).Rows(j)("RMS_SIFRA") Then
                         blnPostoji = True
                         Exit For
                     End If
