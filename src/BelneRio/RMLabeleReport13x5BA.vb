@@ -88,9 +88,9 @@ Public Class RMLabeleReport13x5BA
             For i = 0 To DT.Rows.Count - 1
                 UDatm = False
                 For x = 0 To DS.Tables(0).Rows.Count - 1
-                    ' Items whose PLU is not in the service result are added from the price cache,
+                    ' Items whose code is not in the service result are added from the price cache,
                     ' keyed by store and code. Items missing from the cache get no label.
-                    If DT.Rows(i)("PLU") = NullToNula(DS.Tables(0).Rows(x)("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i)("SKC_SIFRA") = DS.Tables(0).Rows(x)("RMS_SIFRA") Then
                         UDatm = True
                         Exit For
                     End If
