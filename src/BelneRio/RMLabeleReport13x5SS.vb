@@ -120,9 +120,9 @@ Public Class RMLabeleReport13x5SS
             For i = 0 To DT.Rows.Count - 1
                 bPostoji = False
                 For ii = 0 To ds.Tables(0).Rows.Count - 1
-                    ' Items in DT are matched to the service rows by PLU. Unmatched items are
+                    ' Items in DT are matched to the service rows by code. Unmatched items are
                     ' built from cached prices for Sklad, and only if the cache has them.
-                    If DT.Rows(i)("PLU") = NullToNula(ds.Tables(0).Rows(ii)("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i)("SKC_SIFRA") = ds.Tables(0).Rows(ii)("RMS_SIFRA") Then
                         bPostoji = True
                         Exit For
                     End If
