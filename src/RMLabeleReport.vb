@@ -95,12 +95,12 @@ Public Class RMLabeleReport
             Dim argValues(1) As Object
             Dim foundRowSC As DataRow
             Dim novired As DataRow
-            ' Each supplied item with no returned row matching its PLU is added from the cached
+            ' Each supplied item with no returned row matching its code is added from the cached
             ' shelf prices, with a pack size of 1 and blank document fields.
             For i = 0 To DT.Rows.Count - 1
                 bPostoji = False
                 For j As Integer = 0 To Ds.Tables(0).Rows.Count - 1
-                    If DT.Rows(i)("PLU") = NullToNula(Ds.Tables(0).Rows(j)("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i)("SKC_SIFRA") = Ds.Tables(0).Rows(j)("RMS_SIFRA") Then
                         bPostoji = True
                         Exit For
                     End If
