@@ -111,7 +111,7 @@ Public Class RMLabeleReport10x4S
         End Select
 
 
-        ' Price-list rows whose PLU matches no returned ART_POS_PLUKASE are filled from the
+        ' Price-list rows whose SKC_SIFRA matches no returned RMS_SIFRA are filled from the
         ' warehouse price cache. Rows missing from the cache get no label.
         If Not DT Is Nothing Then
             Dim isID As Boolean = False
@@ -119,7 +119,7 @@ Public Class RMLabeleReport10x4S
             For i = 0 To DT.Rows.Count - 1
                 isID = False
                 For j = 0 To DS.Tables(0).Rows.Count - 1
-                    If DT.Rows(i).Item("PLU") = NullToNula(DS.Tables(0).Rows(j).Item("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i).Item("SKC_SIFRA") = DS.Tables(0).Rows(j).Item("RMS_SIFRA") Then
                         isID = True
                         Exit For
                     End If
