@@ -114,14 +114,14 @@ Public Class RMLabeleReport12x5
         Dim R1 As DataRow
         Dim Keys(1) As Object
         Dim Art As DataRow
-        ' Items in DT whose PLU matches no fetched row are added from the price cache. Items
+        ' Items in DT whose code matches no fetched row are added from the price cache. Items
         ' missing from the cache are skipped.
         If DT IsNot Nothing Then
             IMA = False
             For r = 0 To DT.Rows.Count - 1
                 IMA = False
                 For r2 = 0 To myDataSet.Tables(0).Rows.Count - 1
-                    If DT.Rows(r)("PLU") = NullToNula(myDataSet.Tables(0).Rows(r2)("ART_POS_PLUKASE")) Then
+                    If DT.Rows(r)("SKC_SIFRA") = myDataSet.Tables(0).Rows(r2)("RMS_SIFRA") Then
                         IMA = True
                         Exit For
                     End If
