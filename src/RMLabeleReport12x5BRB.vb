@@ -7,7 +7,7 @@ Imports DevExpress.XtraReports.UI
 Public Class RMLabeleReport12x5BRB
     ''' <summary>
     ''' With DT Nothing, labels come from goods receipt RMZ_ID; otherwise from the rows of DT,
-    ''' matched by SKC_SIFRA and PLU.
+    ''' matched by SKC_SIFRA.
     ''' </summary>
     Sub New(ByVal RMZ_ID As Integer, ByVal VS As Short, ByVal Sort As String,
             ByVal isKolicinske As Boolean, ByVal isPaketi As Boolean, Optional ByVal DT As DataTable = Nothing,
@@ -124,7 +124,7 @@ Public Class RMLabeleReport12x5BRB
                 End If
         End Select
         Dim pron As Boolean
-        ' DT rows whose PLU is not among the fetched rows are added from the price cache, keyed by
+        ' DT rows whose code is not among the fetched rows are added from the price cache, keyed by
         ' (Sklad, SKC_SIFRA). Codes not in the cache are skipped.
         If DT IsNot Nothing Then
             Dim redak As DataRow
@@ -134,7 +134,7 @@ Public Class RMLabeleReport12x5BRB
             For i = 0 To DT.Rows.Count - 1
                 pron = False
                 For j = 0 To S.Tables(0).Rows.Count - 1
-                    If DT.Rows(i).Item("PLU") = NullToNula(S.Tables(0).Rows(j).Item("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i).Item("SKC_SIFRA") = S.Tables(0).Rows(j).Item("RMS_SIFRA") Then
                         pron = True
                         Exit For
                     End If
