@@ -100,12 +100,12 @@ Public Class RMLabeleReport12x5DK
             Dim key(1) As Object
             Dim rw1 As DataRow
 
-            ' Adds a label from the cached warehouse prices for each passed row whose PLU matched
+            ' Adds a label from the cached warehouse prices for each passed row whose code matched
             ' none of the returned rows.
             For i = 0 To DT.Rows.Count - 1
                 ima = False
                 For j = 0 To DS.Tables(0).Rows.Count - 1
-                    If DT.Rows(i)("PLU") = NullToNula(DS.Tables(0).Rows(j)("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i)("SKC_SIFRA") = DS.Tables(0).Rows(j)("RMS_SIFRA") Then
                         ima = True
                         Exit For
                     End If
