@@ -168,8 +168,8 @@ Public Class RMLabeleReport12x5DM
                 lFound = False
                 For nJ = 0 To mDataSet.Tables(0).Rows.Count - 1
                     ' A price-list row gets its own label only when no returned row has the same
-                    ' PLU.
-                    If DT.Rows(nI)("PLU") = NullToNula(mDataSet.Tables(0).Rows(nJ)("ART_POS_PLUKASE")) Then
+                    ' code.
+                    If DT.Rows(nI)("SKC_SIFRA") = mDataSet.Tables(0).Rows(nJ)("RMS_SIFRA") Then
                         lFound = True
                         Exit For
                     End If
