@@ -107,8 +107,8 @@ Public Class RMLabeleReport12x5PK
             For i = 0 To DT.Rows.Count - 1
                 is_Added = False
                 For j = 0 To IZVJESTAJI1.Tables(0).Rows.Count - 1
-                    ' Missing PLU reads as 0, so a DT row with PLU 0 counts as already present.
-                    If (DT.Rows(i).Item("PLU") = NullToNula(IZVJESTAJI1.Tables(0).Rows(j).Item("ART_POS_PLUKASE"))) Then
+                    ' A DT row counts as already present when a returned row has its code.
+                    If (DT.Rows(i).Item("SKC_SIFRA") = IZVJESTAJI1.Tables(0).Rows(j).Item("RMS_SIFRA")) Then
                         is_Added = True
                         Exit For
                     End If
