@@ -111,13 +111,13 @@ Public Class RMLabeleReport13x5
             Dim tmp As DataRow
             Dim pKey(1) As Object
 
-            ' List items whose PLU is not already on an ART_POS_PLUKASE of a returned row are
-            ' added from the price cache. A null PLU on the report side compares as 0.
+            ' List items whose SKC_SIFRA is not already on an RMS_SIFRA of a returned row are
+            ' added from the price cache.
             For i = 0 To DT.Rows.Count - 1
                 VecImaArtilUReportu = False
 
                 For s = 0 To DS.Tables(0).Rows.Count - 1
-                    If DT.Rows(i)("PLU") = NullToNula(DS.Tables(0).Rows(s)("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i)("SKC_SIFRA") = DS.Tables(0).Rows(s)("RMS_SIFRA") Then
                         VecImaArtilUReportu = True
                         Exit For
                     End If
