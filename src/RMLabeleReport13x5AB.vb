@@ -53,7 +53,7 @@ Public Class RMLabeleReport13x5AB
         End If
 
 
-        ' Items from DT whose PLU is missing in the returned table are added from the cached
+        ' Items from DT whose code is missing in the returned table are added from the cached
         ' prices for this warehouse and code, before the quantity step so they get repeated too;
         ' items absent from the cache get no label.
         If DT IsNot Nothing Then
@@ -62,7 +62,7 @@ Public Class RMLabeleReport13x5AB
             For i = 0 To DT.Rows.Count - 1
                 isArtikl = False
                 For j = 0 To ds.Tables(0).Rows.Count - 1
-                    If DT.Rows(i)("PLU") = NullToNula(ds.Tables(0).Rows(j)("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i)("SKC_SIFRA") = ds.Tables(0).Rows(j)("RMS_SIFRA") Then
                         isArtikl = True
                         Exit For
                     End If
