@@ -120,7 +120,7 @@ Public Class RMLabeleReport13x5DK
                 For z = 0 To ds.Tables(0).Rows.Count - 1
                     ' Price-list items missing from the service result are rebuilt from the cached
                     ' warehouse prices with a package size of 1.
-                    If DT.Rows(i)("PLU") = NullToNula(ds.Tables(0).Rows(z)("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i)("SKC_SIFRA") = ds.Tables(0).Rows(z)("RMS_SIFRA") Then
                         bNadjen = True
                         Exit For
                     End If
