@@ -121,14 +121,14 @@ Public Class RMLabeleReport13x5EM
         Dim RowToAdd As DataRow
         Dim SkladArtikalCijena As DataRow
         Dim TraziSkladArtikalCijena(1) As Object
-        ' An item whose PLU is on no loaded row is added from the cached store prices, keyed by
+        ' An item whose code is on no loaded row is added from the cached store prices, keyed by
         ' warehouse and code. Items missing from the cache get no label.
         If DT IsNot Nothing Then
             IsArtikalVecUnesen = False
             For i = 0 To DT.Rows.Count - 1
                 IsArtikalVecUnesen = False
                 For j = 0 To ds.Tables(0).Rows.Count - 1
-                    If DT.Rows(i)("PLU") = NullToNula(ds.Tables(0).Rows(j)("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i)("SKC_SIFRA") = ds.Tables(0).Rows(j)("RMS_SIFRA") Then
                         IsArtikalVecUnesen = True
                         Exit For
                     End If
