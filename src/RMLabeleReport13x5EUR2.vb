@@ -104,9 +104,9 @@ Public Class RMLabeleReport13x5EUR2
             For i = 0 To DT.Rows.Count - 1
                 expr = False
                 For j = 0 To Izvjestaji1.Tables(0).Rows.Count - 1
-                    ' A DT item whose PLU matches no returned row is added from the price cache,
-                    ' keyed by (Sklad, SKC_SIFRA). A null PLUKASE compares as zero.
-                    If DT.Rows(i)("PLU") = NullToNula(Izvjestaji1.Tables(0).Rows(j)("ART_POS_PLUKASE")) Then
+                    ' A DT item whose code matches no returned row is added from the price cache,
+                    ' keyed by (Sklad, SKC_SIFRA).
+                    If DT.Rows(i)("SKC_SIFRA") = Izvjestaji1.Tables(0).Rows(j)("RMS_SIFRA") Then
                         expr = True
                         Exit For
                     End If
