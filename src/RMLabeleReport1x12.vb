@@ -73,13 +73,13 @@ Public Class RMLabeleReport1x12
             Dim dr As DataRow
             Dim drc As DataRow
             Dim key(1) As Object
-            ' Price-list rows whose PLU the service already returned are skipped. The rest are
+            ' Price-list rows whose code the service already returned are skipped. The rest are
             ' built from cached prices keyed by warehouse and code, and get no label if absent
             ' from the cache.
             For isD1 = 0 To DT.Rows.Count - 1
                 DodanPutStd = False
                 For id2 As Integer = 0 To ds.Tables(0).Rows.Count - 1
-                    If DT.Rows(isD1).Item("PLU") = NullToNula(ds.Tables(0).Rows(id2).Item("ART_POS_PLUKASE")) Then
+                    If DT.Rows(isD1).Item("SKC_SIFRA") = ds.Tables(0).Rows(id2).Item("RMS_SIFRA") Then
                         DodanPutStd = True
                         Exit For
                     End If
