@@ -68,7 +68,7 @@ Public Class RMLabeleReport2x2M
                 End If
         End Select
         ' Runs after the swap, so rows added here get the same swap of prices. A DT row is added
-        ' only when no returned row has the same PLU and the price cache holds the (Sklad,
+        ' only when no returned row has the same code and the price cache holds the (Sklad,
         ' SKC_SIFRA) key.
         If DT IsNot Nothing Then
             Dim tr As Boolean = False
@@ -76,7 +76,7 @@ Public Class RMLabeleReport2x2M
             For index = 0 To DT.Rows.Count - 1
                 tr = False
                 For i2 = 0 To DS.Tables(0).Rows.Count - 1
-                    If DT.Rows(index)("PLU") = NullToNula(DS.Tables(0).Rows(i2)("ART_POS_PLUKASE")) Then tr = True : Exit For
+                    If DT.Rows(index)("SKC_SIFRA") = DS.Tables(0).Rows(i2)("RMS_SIFRA") Then tr = True : Exit For
                 Next
                 If tr = False Then
                     dKey(0) = Sklad
