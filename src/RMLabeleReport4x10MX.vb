@@ -95,8 +95,8 @@ Public Class RMLabeleReport4x10MX
             For i = 0 To DT.Rows.Count - 1
                 Dim Nasao As Boolean = False
                 For j = 0 To DS.Tables(0).Rows.Count - 1
-                    ' Price list rows are matched to returned rows by PLU.
-                    If DT.Rows(i).Item("PLU") = NullToNula(DS.Tables(0).Rows(j).Item("ART_POS_PLUKASE")) Then
+                    ' Price list rows are matched to returned rows by code.
+                    If DT.Rows(i).Item("SKC_SIFRA") = DS.Tables(0).Rows(j).Item("RMS_SIFRA") Then
                         Nasao = True
                         Exit For
                     End If
