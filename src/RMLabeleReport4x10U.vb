@@ -85,7 +85,7 @@ Public Class RMLabeleReport4x10U
         End Select
 
 
-        ' Price-list items whose PLU matches no returned row are built from the price cache, keyed
+        ' Price-list items whose code matches no returned row are built from the price cache, keyed
         ' by warehouse and item code. Items missing from the cache get no label.
         If DT IsNot Nothing Then
             Dim FindRow As Boolean = False
@@ -93,7 +93,7 @@ Public Class RMLabeleReport4x10U
             For i As Integer = 0 To DT.Rows.Count - 1
                 FindRow = False
                 For j As Integer = 0 To DS.Tables(0).Rows.Count - 1
-                    If DT.Rows(i).Item("PLU") = NullToNula(DS.Tables(0).Rows(j).Item("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i).Item("SKC_SIFRA") = DS.Tables(0).Rows(j).Item("RMS_SIFRA") Then
                         FindRow = True
                         Exit For
                     End If
