@@ -99,7 +99,7 @@ Public Class RMLabeleReport4x6T
             End If
         End If
 
-        ' Adds chosen items the service did not return, matched by PLU, using cached prices keyed
+        ' Adds chosen items the service did not return, matched by code, using cached prices keyed
         ' by (Sklad, SKC_SIFRA). Items missing from the cache get no label.
         If DT IsNot Nothing Then
             Dim bExists As Boolean = False
@@ -109,7 +109,7 @@ Public Class RMLabeleReport4x6T
             For i = 0 To DT.Rows.Count - 1
                 bExists = False
                 For j = 0 To DS.Tables(0).Rows.Count - 1
-                    If DT.Rows(i)("PLU") = NullToNula(DS.Tables(0).Rows(j)("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i)("SKC_SIFRA") = DS.Tables(0).Rows(j)("RMS_SIFRA") Then
                         bExists = True
                         Exit For
                     End If
