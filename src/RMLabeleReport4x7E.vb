@@ -106,7 +106,7 @@ Public Class RMLabeleReport4x7E
                 bPostojiArtikal = False
 
                 For j As Integer = 0 To DS_Local.Tables(0).Rows.Count - 1
-                    If DT.Rows(i)("PLU") = NullToNula(DS_Local.Tables(0).Rows(j)("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i)("SKC_SIFRA") = DS_Local.Tables(0).Rows(j)("RMS_SIFRA") Then
                         bPostojiArtikal = True
                         Exit For
                     End If
