@@ -52,9 +52,9 @@ Public Class RMLabeleReport4x7M
             For i As Integer = 0 To DT.Rows.Count - 1
                 PostojiElement = False
                 For e As Integer = 0 To ds.Tables(0).Rows.Count - 1
-                    ' Items are matched by PLU. Items the service did not return are built below
+                    ' Items are matched by code. Items the service did not return are built below
                     ' from the cached warehouse prices.
-                    If DT.Rows(i)("PLU") = NullToNula(ds.Tables(0).Rows(e)("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i)("SKC_SIFRA") = ds.Tables(0).Rows(e)("RMS_SIFRA") Then
                         PostojiElement = True : Exit For
                     End If
                 Next
