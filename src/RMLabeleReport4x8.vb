@@ -73,12 +73,12 @@ Public Class RMLabeleReport4x8
             Dim _skip As Boolean = False
             Dim row As DataRow, cache_skc As DataRow
             Dim key(1) As Object
-            ' Items whose PLU the service already returned are skipped. Others are looked up by
+            ' Items whose code the service already returned are skipped. Others are looked up by
             ' (Sklad, SKC_SIFRA), and items missing from the cache get no label.
             For i As Integer = 0 To DT.Rows.Count - 1
                 _skip = False
                 For z As Integer = 0 To Izvjestaj1.Tables(0).Rows.Count - 1
-                    If DT.Rows(i).Item("PLU") = NullToNula(Izvjestaj1.Tables(0).Rows(z)("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i).Item("SKC_SIFRA") = Izvjestaj1.Tables(0).Rows(z)("RMS_SIFRA") Then
                         _skip = True : Exit For
                     End If
                 Next
