@@ -408,8 +408,8 @@ Public Class RMLabeleReport4x9B
                 End If
         End Select
 
-        ' Items in the chosen list that the service did not return are matched by PLU, with a null
-        ' PLU counted as zero. They are added from the price cache. Items missing from the cache
+        ' Items in the chosen list that the service did not return are matched by code.
+        ' They are added from the price cache. Items missing from the cache
         ' get no label. These rows come after the swap, so their prices are swapped the same way here.
         If DT IsNot Nothing Then
             Dim nadjen As Boolean = False
@@ -420,7 +420,7 @@ Public Class RMLabeleReport4x9B
             For i = 0 To DT.Rows.Count - 1
                 nadjen = False
                 For j = 0 To ds.Tables(0).Rows.Count - 1
-                    If DT.Rows(i)("PLU") = modPomocneFunkcije.NullToNula(ds.Tables(0).Rows(j)("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i)("SKC_SIFRA") = ds.Tables(0).Rows(j)("RMS_SIFRA") Then
                         nadjen = True
                         Exit For
                     End If
