@@ -94,13 +94,13 @@ Public Class RMLabeleReport4x9B2
 
             Dim key(1) As Object
 
-            ' Each list row whose PLU the service did not return is added from the price cache
+            ' Each list row whose code the service did not return is added from the price cache
             ' with a package of 1. A row with no cache entry under (Sklad, SKC_SIFRA) gets no
             ' label.
             For i = 0 To DT.Rows.Count - 1
                 Pronašao = False
                 For K = 0 To Izvjestaji.Tables(0).Rows.Count - 1
-                    If DT.Rows(i).Item("PLU") = NullToNula(Izvjestaji.Tables(0).Rows(K).Item("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i).Item("SKC_SIFRA") = Izvjestaji.Tables(0).Rows(K).Item("RMS_SIFRA") Then
                         Pronašao = True
                         Exit For
                     End If
