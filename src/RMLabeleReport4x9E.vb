@@ -111,7 +111,7 @@ Public Class RMLabeleReport4x9E
         End Select
 
 
-        ' Items from the list whose PLU matches no returned row get a label from the cached
+        ' Items from the list whose code matches no returned row get a label from the cached
         ' warehouse prices, looked up by (Sklad, SKC_SIFRA). Items missing from the cache get no
         ' label.
         If DT IsNot Nothing Then
@@ -124,7 +124,7 @@ Public Class RMLabeleReport4x9E
             For I As Integer = 0 To DT.Rows.Count - 1
                 Dodaj = False
                 For J As Integer = 0 To ds.Tables(0).Rows.Count - 1
-                    If DT.Rows(I)!PLU = NullToNula(ds.Tables(0).Rows(J)!ART_POS_PLUKASE) Then
+                    If DT.Rows(I)!SKC_SIFRA = ds.Tables(0).Rows(J)!RMS_SIFRA Then
                         Dodaj = True
                         Exit For
                     End If
