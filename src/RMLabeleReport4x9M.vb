@@ -97,9 +97,9 @@ Public Class RMLabeleReport4x9M
             For I = 0 To DT.Rows.Count - 1
                 PostojiDefArt = False
                 For Ii = 0 To pDataSet.Tables(0).Rows.Count - 1
-                    ' The item is matched by PLU, so an item already returned by the service is
+                    ' The item is matched by code, so an item already returned by the service is
                     ' not added twice.
-                    If DT.Rows(I).Item("PLU") = NullToNula(pDataSet.Tables(0).Rows(Ii).Item("ART_POS_PLUKASE")) Then ' ako postoji sa tim plu-om ne dodajemo nista u datatabelu
+                    If DT.Rows(I).Item("SKC_SIFRA") = pDataSet.Tables(0).Rows(Ii).Item("RMS_SIFRA") Then ' ako postoji sa tom sifrom ne dodajemo nista u datatabelu
                         PostojiDefArt = True
                         Exit For
                     End If
