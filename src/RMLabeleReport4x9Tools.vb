@@ -67,7 +67,7 @@ Public Class RMLabeleReport4x9Tools
             fldMPC.DataBindings.Item(0).FormatString = "{0:n" & gZ & "}"
         End If
 
-        ' Items from DT whose PLU matches no returned row are built from the cached price list.
+        ' Items from DT whose code matches no returned row are built from the cached price list.
         ' Items missing from that cache get no label.
         If DT IsNot Nothing Then
             Dim ima As Boolean = False
@@ -77,7 +77,7 @@ Public Class RMLabeleReport4x9Tools
             For i As Integer = 0 To DT.Rows.Count - 1
                 ima = False
                 For j As Integer = 0 To ds.Tables(0).Rows.Count - 1
-                    If DT.Rows(i)("PLU") = NullToNula(ds.Tables(0).Rows(j)("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i)("SKC_SIFRA") = ds.Tables(0).Rows(j)("RMS_SIFRA") Then
                         ima = True
                         Exit For
                     End If
