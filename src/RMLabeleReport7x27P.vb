@@ -106,9 +106,9 @@ Public Class RMLabeleReport7x27P
             For i = 0 To DT.Rows.Count - 1
                 imaGa = False
                 For j = 0 To DS.Tables(0).Rows.Count - 1
-                    ' Articles in DT whose PLU is not in the service result are added from the
+                    ' Articles in DT whose code is not in the service result are added from the
                     ' price cache.
-                    If DT.Rows(i).Item("PLU") = NullToNula(DS.Tables(0).Rows(j).Item("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i).Item("SKC_SIFRA") = DS.Tables(0).Rows(j).Item("RMS_SIFRA") Then
                         imaGa = True
                         Exit For
                     End If
