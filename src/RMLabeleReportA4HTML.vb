@@ -212,7 +212,7 @@ Public Class RMLabeleReportA4HTML
             End If
         End If
 
-        ' Price-list items that matched no service row by PLU are added from the warehouse price
+        ' Price-list items that matched no service row by code are added from the warehouse price
         ' cache, keyed by (Sklad, code). Items missing from the cache are skipped.
         If DT IsNot Nothing Then
             Dim _vecPostoji As Boolean = False
@@ -220,7 +220,7 @@ Public Class RMLabeleReportA4HTML
             For _i = 0 To DT.Rows.Count - 1
                 _vecPostoji = False
                 For _j = 0 To ds.Tables(0).Rows.Count - 1
-                    If DT.Rows(_i)("PLU") = NullToNula(ds.Tables(0).Rows(_j)("ART_POS_PLUKASE")) Then
+                    If DT.Rows(_i)("SKC_SIFRA") = ds.Tables(0).Rows(_j)("RMS_SIFRA") Then
                         _vecPostoji = True
                         Exit For
                     End If
