@@ -199,7 +199,7 @@ Public Class RMLabeleReportZebra1
 
         End Select
 
-        ' Price list items whose PLU is not among the returned rows (a null PLU counts as 0) are
+        ' Price list items whose code is not among the returned rows are
         ' rebuilt from the warehouse price cache. Items missing from the cache get no label. This
         ' runs after the price step, so these rows take the same MPC here.
         If DT IsNot Nothing Then
@@ -215,7 +215,7 @@ Public Class RMLabeleReportZebra1
                 Postoji = False
 
                 For j = 0 To DS.Tables(0).Rows.Count - 1
-                    If DT.Rows(i).Item("PLU") = NullToNula(DS.Tables(0).Rows(j).Item("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i).Item("SKC_SIFRA") = DS.Tables(0).Rows(j).Item("RMS_SIFRA") Then
                         Postoji = True
                         Exit For
                     End If
