@@ -260,9 +260,9 @@ Partial Public Class RMLabeleUpitnaForm
                 bolja = False
                 Dim n As Integer
                 For n = 0 To DS.Tables(0).Rows.Count - 1
-                    ' DT rows whose PLU does not appear on any fetched row get a label built from
-                    ' cached warehouse prices. A null PLU on the fetched side counts as 0.
-                    If DT.Rows(i).Item("PLU") = NullToNula(DS.Tables(0).Rows(n).Item("ART_POS_PLUKASE")) Then
+                    ' DT rows whose code does not appear on any fetched row get a label built from
+                    ' cached warehouse prices.
+                    If DT.Rows(i).Item("SKC_SIFRA") = DS.Tables(0).Rows(n).Item("RMS_SIFRA") Then
                         bolja = True
                         Exit For
                     End If
