@@ -89,7 +89,7 @@ Public Class RMLabeleReport4x9BD
                 'pronadji sifru u ds
                 UbacenaSifra = False
                 For j = 0 To ds.Tables(0).Rows.Count - 1
-                    If DT.Rows(i)("PLU") = NullToNula(ds.Tables(0).Rows(j)("ART_POS_PLUKASE")) Then
+                    If DT.Rows(i)("SKC_SIFRA") = ds.Tables(0).Rows(j)("RMS_SIFRA") Then
                         UbacenaSifra = True
                         Exit For
                     End If
