@@ -46,6 +46,7 @@ Public Class RMLagerLista
             End If
 
         Catch ex As Exception
+            _CloudRM.Abort()
             GlobalServiceMessage("RMLagerListaReport", ex.ToString)
             Return
         End Try
