@@ -45,6 +45,7 @@ Public Class RMNarudzbeDOB
                 End If
                 CRM.Close()
             Catch ex As Exception
+                CRM.Abort()
                 GlobalServiceMessage("RMNarudzbaDOB", StPoruka & " " & ex.Message)
                 ' On a service error the report keeps its designer placeholder texts and has no
                 ' rows.
