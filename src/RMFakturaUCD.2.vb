@@ -27,16 +27,29 @@ Partial Class RMFakturaUCD
         CType(sender, DevExpress.XtraReports.UI.XRLabel).Text = FormatNumber(iznosSaPDV - uplata, 2)
     End Sub
 
+    Private napomenaLokacija As Nullable(Of Drawing.PointF)
+    Private trosarinaVidljiva As Boolean
+
     Private Sub GFNaslovi_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles GFNaslovi.BeforePrint
+        If Not napomenaLokacija.HasValue Then
+            napomenaLokacija = fldNapomena.LocationF
+            trosarinaVidljiva = lblTrosarina.Visible
+        End If
         Dim uplata As Decimal = Convert.ToDecimal(GetCurrentColumnValue("UPLATA"))
         Dim bezTr As Boolean = Convert.ToBoolean(GetCurrentColumnValue("BEZTROSARINE"))
         ' Payment and balance rows are hidden together, so a balance only appears when something
-        ' was paid. This handler only hides rows and never shows them again.
+        ' was paid. Each invoice's footer sets them again, and the excise rows and note go back to
+        ' the constructor's layout.
         If uplata = 0 Then
             sumUplata.Visible = False
             lbsUplata.Visible = False
             sumZaPlatiti.Visible = False
             lbsZaPlatiti.Visible = False
+        Else
+            sumUplata.Visible = True
+            lbsUplata.Visible = True
+            sumZaPlatiti.Visible = True
+            lbsZaPlatiti.Visible = True
         End If
         If bezTr = True Then
             lblTrosarina.Visible = False
@@ -45,6 +58,12 @@ Partial Class RMFakturaUCD
             sumPrelevman.Visible = False
             ' Moves the note up into the space left by the hidden excise row.
             fldNapomena.LocationF = New Drawing.Point(0, CInt(lblTrosarina.LocationF.Y))
+        Else
+            lblTrosarina.Visible = trosarinaVidljiva
+            sumTrosarina.Visible = trosarinaVidljiva
+            lblPrelevman.Visible = trosarinaVidljiva
+            sumPrelevman.Visible = trosarinaVidljiva
+            fldNapomena.LocationF = napomenaLokacija.Value
         End If
     End Sub
 
