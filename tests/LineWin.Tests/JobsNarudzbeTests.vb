@@ -291,4 +291,31 @@ Public Class JobsNarudzbeTests
         End Try
     End Sub
 
+    ' A VP customer order with the line A1 x 2: a new line entered as the same article by its name ("-Mlijeko") is
+    ' asked about as a duplicate, as the typed code would be.
+    <Fact>
+    Public Sub CustomerOrderAsksAboutTheSameArticleEnteredByItsName()
+        Sifre()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim nar = Kupaca(f, f.rpVP, f.btnVPNarudzbeKupaca)
+            Klik(nar.btnNovoZaglavlje)
+            Unesi(nar.txtKupac, "K1")
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(nar.btnSnimiZag)))
+            Assert.True(SacekajDok(Function() nar.GVZag.RowCount = 1 AndAlso CInt(nar.GVZag.GetFocusedRowCellValue(nar.colRMZ_ID)) > 0))
+            Klik(nar.btnNovaStavka)
+            Assert.True(Unesi(nar.txtSifra, "A1"))
+            nar.ceKolicina.EditValue = 2D
+            Unesi(nar.ceKolicina, "2")
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(nar.btnSnimiSta)))
+            Assert.True(SacekajDok(Function() nar.GVSta.RowCount = 1))
+            Klik(nar.btnNovaStavka)
+            Dim poruke = Tekstovi(Sub() Unesi(nar.txtSifra, "-Mlijeko"))
+            Assert.Single(poruke)
+            Assert.Contains(LR(1502, -1), poruke(0))
+            Assert.Equal("A1", nar.txtSifra.Text)
+            ZatvoriPoruke(Sub() nar.Close())
+        End Using
+    End Sub
+
 End Class
