@@ -318,4 +318,24 @@ Public Class JobsNarudzbeTests
         End Using
     End Sub
 
+    ' A VP customer order saved: with the focus on its warehouse's group row (no order there) no new line is started.
+    <Fact>
+    Public Sub CustomerOrderStartsNoLineOnTheWarehousesGroupRow()
+        Sifre()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim nar = Kupaca(f, f.rpVP, f.btnVPNarudzbeKupaca)
+            Klik(nar.btnNovoZaglavlje)
+            Unesi(nar.txtKupac, "K1")
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(nar.btnSnimiZag)))
+            Assert.True(SacekajDok(Function() nar.GVZag.RowCount = 1 AndAlso CInt(nar.GVZag.GetFocusedRowCellValue(nar.colRMZ_ID)) > 0))
+            Assert.True(nar.GVZag.IsGroupRow(-1))
+            nar.GVZag.FocusedRowHandle = -1
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(nar.btnNovaStavka)))
+            ' The line's entry (Esc cancels the line) is not opened.
+            Assert.NotSame(nar.btnOtkaziSta, nar.CancelButton)
+            ZatvoriPoruke(Sub() nar.Close())
+        End Using
+    End Sub
+
 End Class
