@@ -10,7 +10,7 @@ Public Class RMLabeleReport12x5A
 
     ''' <summary>
     ''' With DT Nothing the items come from document RMZ_ID. Otherwise they come from the item list
-    ''' in DT, matched by SKC_SIFRA, PLU and KOL.
+    ''' in DT, matched by SKC_SIFRA and KOL.
     ''' </summary>
     Public Sub New(ByVal RMZ_ID As Integer, ByVal VS As Short, ByVal Sort As String, ByVal isKolicinske As Boolean, ByVal isPaketi As Boolean, Optional ByVal DT As DataTable = Nothing, Optional Sklad As Short = 0, Optional BezCrta As Boolean = False, Optional PozivIzPomDok As Boolean = False, Optional ByVal VD As Short = 0, Optional ByVal KaoMPC As Boolean = False)
         MyBase.New()

@@ -282,8 +282,8 @@ Partial Public Class RMNarucenoIsporucenoReport
     End Sub
 
     ''' <summary>
-    ''' Fills the header and footer texts. Prezime must be non-empty, or Substring throws, and that
-    ''' exception surfaces in lblError through the constructor's catch.
+    ''' Fills the header and footer texts. An exception here surfaces in lblError through the
+    ''' constructor's catch.
     ''' </summary>
     Private Sub FixedResursi()
 
