@@ -276,7 +276,7 @@ Public Class JobsIspisTests
         Assert.Equal(1, r.Pages.Count)
     End Sub
 
-    ' The same list's labels in the layouts RMLabeleReport, 12x5 and 13x5DK (wholesale prices VS 1): A3, added
+    ' The same list's labels in the layouts RMLabeleReport, 12x5, 13x5DK, 3x13 and 4x9B (wholesale prices VS 1): A3, added
     ' from the program's price cache, prints its wholesale 20 in fldMPC (RMS_MPC) as A1 from the service does, not 23.40.
     <Fact>
     Public Sub ListLabelsFromThePriceCachePrintTheWholesalePriceInEachLayout()
@@ -293,7 +293,9 @@ Public Class JobsIspisTests
             Dim tablice As New Dictionary(Of String, DataTable) From {
                 {"RMLabeleReport", New RMLabeleReport(0, 1, "", False, False, dt, 1S).RmIzvjestaji1.Tables("RobnoTablica")},
                 {"RMLabeleReport12x5", New RMLabeleReport12x5(0, 1, "", False, False, dt, 1S).RmIzvjestaji1.Tables("RobnoTablica")},
-                {"RMLabeleReport13x5DK", New RMLabeleReport13x5DK(0, 1, "", False, False, dt, 1S).RmIzvjestaji1.Tables("RobnoTablica")}}
+                {"RMLabeleReport13x5DK", New RMLabeleReport13x5DK(0, 1, "", False, False, dt, 1S).RmIzvjestaji1.Tables("RobnoTablica")},
+                {"RMLabeleReport3x13", New RMLabeleReport3x13(0, 1, "", False, False, dt, 1S).RmIzvjestaji1.Tables("RobnoTablica")},
+                {"RMLabeleReport4x9B", New RMLabeleReport4x9B(0, 1, "", False, False, dt, 1S).RmIzvjestaji1.Tables("RobnoTablica")}}
             For Each t In tablice
                 Assert.True(10D = CDec(t.Value.Select("RMS_SIFRA = 'A1'").Single()("RMS_MPC")), t.Key & " A1")
                 Assert.True(20D = CDec(t.Value.Select("RMS_SIFRA = 'A3'").Single()("RMS_MPC")), t.Key & " A3")
@@ -302,31 +304,6 @@ Public Class JobsIspisTests
             classCjenovnik.cacheSkladCijene.Rows.Remove(c)
         End Try
     End Sub
-
-    ' The 3x13 labels of a list (RMLabeleUpitnaForm's layout with a list, wholesale prices VS 1): A1 comes from the service,
-    ' A3 (no price kept on the server) from the program's price cache; both print the wholesale price in fldMPC
-    ' (RMS_MPC), A3 its 20 and not its retail 23.40.
-    <Fact>
-    Public Sub ListLabelsOf3x13FromThePriceCachePrintTheWholesalePriceToo()
-        Pokreni(JobsAlatiTests.Podaci())
-        JobsAlatiTests.Sifre()
-        Assert.True(SacekajDok(Function() classCjenovnik.cacheSkladCijene IsNot Nothing AndAlso classCjenovnik.cacheSkladCijene.Rows.Find(New Object() {1, "A1"}) IsNot Nothing))
-        Dim c = classCjenovnik.cacheSkladCijene.NewRow()
-        c("SKC_SKLADISTE") = 1 : c("SKC_SIFRA") = "A3" : c("SKC_CIJENABEZ") = 20 : c("SKC_CIJENASA") = 23.4 : c("ART_NAZIV") = "Kutija" : c("ART_JM") = "kom"
-        classCjenovnik.cacheSkladCijene.Rows.Add(c)
-        Try
-            Dim dt As New DataTable
-            dt.Columns.Add("SKC_SIFRA") : dt.Columns.Add("PLU", GetType(Integer)) : dt.Columns.Add("KOL", GetType(Integer))
-            dt.Rows.Add("A1", 1, 1) : dt.Rows.Add("A3", 3, 1)
-            Dim r As New RMLabeleReport3x13(0, 1, "", False, False, dt, 1S)
-            Dim t = r.RmIzvjestaji1.Tables("RobnoTablica")
-            Assert.Equal(10D, CDec(t.Select("RMS_SIFRA = 'A1'").Single()("RMS_MPC")))
-            Assert.Equal(20D, CDec(t.Select("RMS_SIFRA = 'A3'").Single()("RMS_MPC")))
-        Finally
-            classCjenovnik.cacheSkladCijene.Rows.Remove(c)
-        End Try
-    End Sub
-
 
     ' The package labels (RMLabeleUpitnaForm's "paketi") of a list whose A3 comes from the program's price cache, which
     ' carries no quantities: the 3x13 labels are built, one of A1 and one of A3.
@@ -350,24 +327,27 @@ Public Class JobsIspisTests
         End Try
     End Sub
 
-
-    ' The 3x8BM labels (RMLabeleUpitnaForm's first layout) and the 3x8A labels of 24 copies of A1 each fill one A4 sheet
-    ' of 3 x 8: eight rows of the detail band fit between the top and bottom margins.
+    ' A full A4 sheet of copies of A1 fills one page in each layout: 24 labels of 3x8BM (RMLabeleUpitnaForm's first
+    ' layout), 3x8A and 3x8P2 (3 x 8, 3x8P2 filled down then across), 40 of 4x10U (4 x 10); the rows of the detail band fit
+    ' between the top and bottom margins.
     <Fact>
-    Public Sub TwentyFourLabelsOf3x8BMAnd3x8AFillOneSheet()
+    Public Sub AFullSheetOfLabelsFillsOnePageInEachLayout()
         Pokreni(JobsAlatiTests.Podaci())
         JobsAlatiTests.Sifre()
-        Dim dt As New DataTable
-        dt.Columns.Add("SKC_SIFRA") : dt.Columns.Add("PLU", GetType(Integer)) : dt.Columns.Add("KOL", GetType(Integer))
-        dt.Rows.Add("A1", 1, 24)
-        Dim bm As New RMLabeleReport3x8BM(0, 1, "", True, False, dt, 1S)
-        Assert.Equal(24, bm.RmIzvjestaji1.Tables("RobnoTablica").Rows.Count)
-        bm.CreateDocument()
-        Assert.Equal(1, bm.Pages.Count)
-        Dim a As New RMLabeleReport3x8A(0, 1, "", True, False, dt, 1S)
-        Assert.Equal(24, a.RmIzvjestaji1.Tables("RobnoTablica").Rows.Count)
-        a.CreateDocument()
-        Assert.Equal(1, a.Pages.Count)
+        Dim izgledi As New Dictionary(Of String, Tuple(Of Integer, Func(Of DataTable, Object))) From {
+            {"3x8BM", Tuple.Create(24, CType(Function(d) New RMLabeleReport3x8BM(0, 1, "", True, False, d, 1S), Func(Of DataTable, Object)))},
+            {"3x8A", Tuple.Create(24, CType(Function(d) New RMLabeleReport3x8A(0, 1, "", True, False, d, 1S), Func(Of DataTable, Object)))},
+            {"3x8P2", Tuple.Create(24, CType(Function(d) New RMLabeleReport3x8P2(0, 1, "", True, False, d, 1S), Func(Of DataTable, Object)))},
+            {"4x10U", Tuple.Create(40, CType(Function(d) New RMLabeleReport4x10U(0, 1, "", True, False, d, 1S), Func(Of DataTable, Object)))}}
+        For Each izgled In izgledi
+            Dim dt As New DataTable
+            dt.Columns.Add("SKC_SIFRA") : dt.Columns.Add("PLU", GetType(Integer)) : dt.Columns.Add("KOL", GetType(Integer))
+            dt.Rows.Add("A1", 1, izgled.Value.Item1)
+            Dim r = izgled.Value.Item2(dt)
+            Assert.True(izgled.Value.Item1 = r.DataSource.Tables(r.DataMember).Rows.Count, izgled.Key & " labels")
+            r.CreateDocument()
+            Assert.True(1 = r.Pages.Count, izgled.Key & " pages")
+        Next
     End Sub
 
     ' The 3x8EUR2 labels of a list (RMLabeleUpitnaForm with a list) of A1 and A3, neither with a till PLU: A1 comes from the
@@ -392,60 +372,6 @@ Public Class JobsIspisTests
         Finally
             classCjenovnik.cacheSkladCijene.Rows.Remove(c)
         End Try
-    End Sub
-
-    ' The 3x8P2 labels (RMLabeleUpitnaForm's layout 53, filled down then across) of 24 copies of A1 fill one A4 sheet of
-    ' 3 x 8: eight rows of the detail band fit between the 20-unit top and bottom margins.
-    <Fact>
-    Public Sub TwentyFourLabelsOf3x8P2FillOneSheet()
-        Pokreni(JobsAlatiTests.Podaci())
-        JobsAlatiTests.Sifre()
-        Dim dt As New DataTable
-        dt.Columns.Add("SKC_SIFRA") : dt.Columns.Add("PLU", GetType(Integer)) : dt.Columns.Add("KOL", GetType(Integer))
-        dt.Rows.Add("A1", 1, 24)
-        Dim r As New RMLabeleReport3x8P2(0, 1, "", True, False, dt, 1S)
-        Assert.Equal(24, r.RmIzvjestaji1.Tables("RobnoTablica").Rows.Count)
-        r.CreateDocument()
-        Assert.Equal(1, r.Pages.Count)
-    End Sub
-
-    ' The 4x9B labels of a list (RMLabeleUpitnaForm's layout 4x9B, wholesale prices VS 1): A1 comes from the service,
-    ' A3 (no price kept on the server) from the program's price cache; both print the wholesale price in fldMPC
-    ' (RMS_MPC), A3 its 20 and not its retail 23.40.
-    <Fact>
-    Public Sub ListLabelsOf4x9BFromThePriceCachePrintTheWholesalePriceToo()
-        Pokreni(JobsAlatiTests.Podaci())
-        JobsAlatiTests.Sifre()
-        Assert.True(SacekajDok(Function() classCjenovnik.cacheSkladCijene IsNot Nothing AndAlso classCjenovnik.cacheSkladCijene.Rows.Find(New Object() {1, "A1"}) IsNot Nothing))
-        Dim c = classCjenovnik.cacheSkladCijene.NewRow()
-        c("SKC_SKLADISTE") = 1 : c("SKC_SIFRA") = "A3" : c("SKC_CIJENABEZ") = 20 : c("SKC_CIJENASA") = 23.4 : c("ART_NAZIV") = "Kutija" : c("ART_JM") = "kom"
-        classCjenovnik.cacheSkladCijene.Rows.Add(c)
-        Try
-            Dim dt As New DataTable
-            dt.Columns.Add("SKC_SIFRA") : dt.Columns.Add("PLU", GetType(Integer)) : dt.Columns.Add("KOL", GetType(Integer))
-            dt.Rows.Add("A1", 1, 1) : dt.Rows.Add("A3", 3, 1)
-            Dim r As New RMLabeleReport4x9B(0, 1, "", False, False, dt, 1S)
-            Dim t = r.RmIzvjestaji1.Tables("RobnoTablica")
-            Assert.Equal(10D, CDec(t.Select("RMS_SIFRA = 'A1'").Single()("RMS_MPC")))
-            Assert.Equal(20D, CDec(t.Select("RMS_SIFRA = 'A3'").Single()("RMS_MPC")))
-        Finally
-            classCjenovnik.cacheSkladCijene.Rows.Remove(c)
-        End Try
-    End Sub
-
-    ' The 4x10U labels (RMLabeleUpitnaForm's layout 4x10U) of 40 copies of A1 fill one A4 sheet of 4 x 10: ten rows of the
-    ' detail band fit between the 20-unit top and bottom margins.
-    <Fact>
-    Public Sub FortyLabelsOf4x10UFillOneSheet()
-        Pokreni(JobsAlatiTests.Podaci())
-        JobsAlatiTests.Sifre()
-        Dim dt As New DataTable
-        dt.Columns.Add("SKC_SIFRA") : dt.Columns.Add("PLU", GetType(Integer)) : dt.Columns.Add("KOL", GetType(Integer))
-        dt.Rows.Add("A1", 1, 40)
-        Dim r As New RMLabeleReport4x10U(0, 1, "", True, False, dt, 1S)
-        Assert.Equal(40, r.RmIzvjestaji1.Tables("RobnoTablica").Rows.Count)
-        r.CreateDocument()
-        Assert.Equal(1, r.Pages.Count)
     End Sub
 
     ' The 3x13 labels of a receipt's line of 10 of A1, packed by 4 (RMLabeleUpitnaForm's "paketi"): a label a package, the
