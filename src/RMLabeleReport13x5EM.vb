@@ -167,9 +167,9 @@ Public Class RMLabeleReport13x5EM
                     If ds.Tables(0).Rows(i)("ART_PAKOVANJE") = 0 Then
                         ds.Tables(0).Rows(i)("ART_PAKOVANJE") = 1   ''ako je pakovanje nula staviti na 1 da bi se printale labele
                     End If
-                    ' The row itself is the first label, so copies start at 2. The quotient
-                    ' becomes the Integer loop bound: 12 units in packs of 4 gives 3, which is two
-                    ' copies plus the original.
+                    ' The row itself is the first label, so copies start at 2. The quotient,
+                    ' rounded up, is the loop bound: 12 units in packs of 4 gives 3, which is two
+                    ' copies plus the original, and 10 in packs of 4 gives 2.5, rounded up to 3.
                     For j = 2 To CInt(Math.Ceiling((ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ")) / ds.Tables(0).Rows(i)("ART_PAKOVANJE")))
                         ds.Tables(0).ImportRow(ds.Tables(0).Rows(i))
                     Next j

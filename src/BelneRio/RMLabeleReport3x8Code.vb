@@ -138,8 +138,7 @@ Public Class RMLabeleReport3x8Code
 
                     ' Starts at 2 because the row itself is the first label. The upper bound is
                     ' evaluated once, so copies appended by ImportRow are not expanded again here.
-                    ' The quotient is rounded up, e.g. 12/6 gives 2 labels and 10/4 gives
-                    ' 3.
+                    ' The quotient is rounded up, e.g. 12/6 gives 2 labels and 10/4 gives 3.
                     For k As Integer = 2 To CInt(Math.Ceiling(CInt(ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ")) / ds.Tables(0).Rows(i)("ART_PAKOVANJE")))
                         ds.Tables(0).ImportRow(ds.Tables(0).Rows(i))
                     Next
