@@ -448,8 +448,8 @@ Public Class RMLabeleReport3x8Bar
                     ' quantity of 12 with a package of 4 gives 3 labels, which is 2 copies added.
                     For RED = 2 To CInt(Math.Ceiling(CInt(NS.Tables(0).Rows(Z).Item("RMS_ULAZ") + NS.Tables(0).Rows(Z).Item("RMS_IZLAZ")) / NS.Tables(0).Rows(Z).Item("ART_PAKOVANJE")))
                         ' The loop bound is read once, so copies appended here are not expanded
-                        ' again in this loop. With isKolicinske also set the quantity step does
-                        ' not run.
+                        ' again in this loop. With isKolicinske also set for a document the
+                        ' quantity step does not run.
                         NS.Tables(0).ImportRow(NS.Tables(0).Rows(Z))
                     Next
 

@@ -32,16 +32,6 @@ Public Class RMLabeleReportZebra1
         'This call is required by the Windows Form Designer.
         InitializeComponent()
 
-        Dim EAN13Visina As Integer = 0
-
-        If PrikaziEAN13 Then
-            ' CInt rounds the designer height of 48.24479 to 48.
-            EAN13Visina = CInt(fldEAN13.SizeF.Height)
-        Else
-            EAN13Visina = 0
-        End If
-
-
         Me.Margins = New Printing.Margins(ZebraMarginLeft, ZebraMarginRight, ZebraMarginTop, ZebraMarginBottom)
         Me.PageWidth = ZebraWidth
         Me.PageHeight = ZebraHeight
