@@ -307,7 +307,7 @@ Partial Public Class PrijenosniceForm
         Dim cInd As Integer
         Dim Poruka, IsprvnaVrijednost As String
         Dim CheckDDC As Boolean
-        Dim cbr, RoukovaboID As Integer
+        Dim cbr As Integer
 
         If myPRIKAZ = 1 Then Exit Sub
         ' Users with a right below 4 cannot delete.
@@ -352,8 +352,6 @@ Partial Public Class PrijenosniceForm
         For Each cInd In GVZag.GetSelectedRows
             'Provjera Jel svi imaju prazno DDC
             If IsprvnaVrijednost = "" Then
-                ' RoukovaboID is set from the first selected row only.
-                RoukovaboID = GVZag.GetRowCellValue(cInd, colRMZ_ID)
                 IsprvnaVrijednost = GVZag.GetRowCellValue(cInd, colRMZ_ID).ToString & "," & GVZag.GetRowCellValue(cInd, colRMZ_OTAC_ID).ToString
             Else
                 IsprvnaVrijednost = IsprvnaVrijednost & "," & GVZag.GetRowCellValue(cInd, colRMZ_ID).ToString & "," & GVZag.GetRowCellValue(cInd, colRMZ_OTAC_ID).ToString

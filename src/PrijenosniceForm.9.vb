@@ -60,7 +60,6 @@ Partial Public Class PrijenosniceForm
                                         ' Stores RMS_ID,RMS_OTACID pairs, e.g. rows 5/2 and 7/2
                                         ' give "5,2,7,2".
                                         ids = GVSta.GetRowCellValue(myRowHandle, colRMS_ID).ToString & "," & GVSta.GetRowCellValue(myRowHandle, colRMS_OTACID).ToString
-                                        itemId = GVSta.GetRowCellValue(myRowHandle, colRMS_ID)
                                     Else
                                         ids = ids & "," & GVSta.GetRowCellValue(myRowHandle, colRMS_ID).ToString & "," & GVSta.GetRowCellValue(myRowHandle, colRMS_OTACID).ToString
                                     End If
@@ -73,14 +72,14 @@ Partial Public Class PrijenosniceForm
                                 ' gone.
                                 myFasRowIndex = GVSta.FocusedRowHandle
 
-                                Dim delRows As New System.Collections.Generic.List(Of System.Data.DataRow)
+                                Dim delRows As New List(Of DataRow)
                                 For Each myRowHandle In GVSta.GetSelectedRows
                                     itemId = GVSta.GetRowCellValue(myRowHandle, colRMS_ID)
                                     classRMSta.DeletePrijenosnicaStavka(itemId)
                                     delRows.Add(GVSta.GetDataRow(myRowHandle))
                                 Next
 
-                                For Each delRow As System.Data.DataRow In delRows
+                                For Each delRow As DataRow In delRows
                                     dtSta.Rows.Remove(delRow)
                                 Next
 

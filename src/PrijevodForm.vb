@@ -59,12 +59,10 @@ Public Class PrijevodForm
                 wcfSifrarnici.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudSifrarnici2"))
                 Try
                     vMsg = wcfSifrarnici.Artikli_PromjeniNaziv(gFirmaGUID, txtPrevediIz.Text, txtPrevediU.Text, Me.Vrsta, Me.Prijenos)
+                    wcfSifrarnici.Close()
                     If Not String.IsNullOrEmpty(vMsg) Then
-                        wcfSifrarnici.Close()
                         WarningMessage(vMsg)
                         Return
-                    Else
-                        wcfSifrarnici.Close()
                     End If
                 Catch ex As Exception
                     ' Service failures are reported here and not rethrown.

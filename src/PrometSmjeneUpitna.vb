@@ -367,8 +367,9 @@ Public Class PrometSmjeneUpitna
     End Sub
 
     ''' <summary>
-    ''' In a retail warehouse, choosing one register forces the register filter on and locks it, so that register's number
-    ''' reaches the report. Going back to 255 only unlocks the box and leaves it checked.
+    ''' In a retail warehouse, choosing one register forces the register filter on and locks it, so
+    ''' that register's number reaches the report. Going back to 255 only unlocks the box and leaves
+    ''' it checked.
     ''' </summary>
     Private Sub LookupKasa_EditValueChanged(sender As Object, e As EventArgs) Handles LookupKasa.EditValueChanged
         If Not isLoading AndAlso myVS = VrsteSkladista.MaloprodajnoSkladiste Then

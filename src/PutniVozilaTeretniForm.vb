@@ -298,7 +298,6 @@ Public Class PutniVozilaTeretniForm
                 ' Only a row with a number goes through classPutniVozilaTeretni.Brisi. An empty
                 ' return string means success.
                 If myBroj <> "" Then
-                    myRowIndex = GView.FocusedRowHandle
                     myError = classPutniVozilaTeretni.Brisi(myBroj, myDatum)
                 End If
 
