@@ -48,6 +48,16 @@ Public Class JobsIspisTests
         File.Delete(fajl & ".pdf")
     End Function
 
+    ''' <summary>A3 (no price kept on the server) added to the program's price cache of warehouse 1, wholesale 20 and retail
+    ''' 23.40, once the cache holds the start's A1; the caller removes the row.</summary>
+    Private Shared Function A3UCjenovniku() As DataRow
+        Assert.True(SacekajDok(Function() classCjenovnik.cacheSkladCijene IsNot Nothing AndAlso classCjenovnik.cacheSkladCijene.Rows.Find(New Object() {1, "A1"}) IsNot Nothing))
+        Dim c = classCjenovnik.cacheSkladCijene.NewRow()
+        c("SKC_SKLADISTE") = 1 : c("SKC_SIFRA") = "A3" : c("SKC_CIJENABEZ") = 20 : c("SKC_CIJENASA") = 23.4 : c("ART_NAZIV") = "Kutija" : c("ART_JM") = "kom"
+        classCjenovnik.cacheSkladCijene.Rows.Add(c)
+        Return c
+    End Function
+
     ' The 3x8 barcode labels (RMLabeleUpitnaForm's layout 10, RMLabeleReport3x8Bar) of a price list's articles A1 and A2,
     ' each with the barcode the article keeps: "Ulaz: [RMZ_DOK]" prints the row's document field (blank for a price list's
     ' labels) instead of the bracketed name, and each label's barcode is drawn (a picture where the bars go).
@@ -244,10 +254,7 @@ Public Class JobsIspisTests
     Public Sub ListLabelsFromThePriceCachePrintTheWholesalePriceToo()
         Pokreni(JobsAlatiTests.Podaci())
         JobsAlatiTests.Sifre()
-        Assert.True(SacekajDok(Function() classCjenovnik.cacheSkladCijene IsNot Nothing AndAlso classCjenovnik.cacheSkladCijene.Rows.Find(New Object() {1, "A1"}) IsNot Nothing))
-        Dim c = classCjenovnik.cacheSkladCijene.NewRow()
-        c("SKC_SKLADISTE") = 1 : c("SKC_SIFRA") = "A3" : c("SKC_CIJENABEZ") = 20 : c("SKC_CIJENASA") = 23.4 : c("ART_NAZIV") = "Kutija" : c("ART_JM") = "kom"
-        classCjenovnik.cacheSkladCijene.Rows.Add(c)
+        Dim c = A3UCjenovniku()
         Try
             Dim dt As New DataTable
             dt.Columns.Add("SKC_SIFRA") : dt.Columns.Add("PLU", GetType(Integer)) : dt.Columns.Add("KOL", GetType(Integer))
@@ -282,14 +289,9 @@ Public Class JobsIspisTests
     Public Sub ListLabelsFromThePriceCachePrintTheWholesalePriceInEachLayout()
         Pokreni(JobsAlatiTests.Podaci())
         JobsAlatiTests.Sifre()
-        Assert.True(SacekajDok(Function() classCjenovnik.cacheSkladCijene IsNot Nothing AndAlso classCjenovnik.cacheSkladCijene.Rows.Find(New Object() {1, "A1"}) IsNot Nothing))
-        Dim c = classCjenovnik.cacheSkladCijene.NewRow()
-        c("SKC_SKLADISTE") = 1 : c("SKC_SIFRA") = "A3" : c("SKC_CIJENABEZ") = 20 : c("SKC_CIJENASA") = 23.4 : c("ART_NAZIV") = "Kutija" : c("ART_JM") = "kom"
-        classCjenovnik.cacheSkladCijene.Rows.Add(c)
+        Dim c = A3UCjenovniku()
         Try
-            Dim dt As New DataTable
-            dt.Columns.Add("SKC_SIFRA") : dt.Columns.Add("PLU", GetType(Integer)) : dt.Columns.Add("KOL", GetType(Integer))
-            dt.Rows.Add("A1", 1, 1) : dt.Rows.Add("A3", 3, 1)
+            Dim dt = ScreensCServer.T("", {"SKC_SIFRA", "PLU", "KOL"}, {"A1", 1, 1}, {"A3", 3, 1})
             Dim tablice As New Dictionary(Of String, DataTable) From {
                 {"RMLabeleReport", New RMLabeleReport(0, 1, "", False, False, dt, 1S).RmIzvjestaji1.Tables("RobnoTablica")},
                 {"RMLabeleReport12x5", New RMLabeleReport12x5(0, 1, "", False, False, dt, 1S).RmIzvjestaji1.Tables("RobnoTablica")},
@@ -311,14 +313,9 @@ Public Class JobsIspisTests
     Public Sub PackageLabelsOfAListWithARowFromThePriceCacheAreBuilt()
         Pokreni(JobsAlatiTests.Podaci())
         JobsAlatiTests.Sifre()
-        Assert.True(SacekajDok(Function() classCjenovnik.cacheSkladCijene IsNot Nothing AndAlso classCjenovnik.cacheSkladCijene.Rows.Find(New Object() {1, "A1"}) IsNot Nothing))
-        Dim c = classCjenovnik.cacheSkladCijene.NewRow()
-        c("SKC_SKLADISTE") = 1 : c("SKC_SIFRA") = "A3" : c("SKC_CIJENABEZ") = 20 : c("SKC_CIJENASA") = 23.4 : c("ART_NAZIV") = "Kutija" : c("ART_JM") = "kom"
-        classCjenovnik.cacheSkladCijene.Rows.Add(c)
+        Dim c = A3UCjenovniku()
         Try
-            Dim dt As New DataTable
-            dt.Columns.Add("SKC_SIFRA") : dt.Columns.Add("PLU", GetType(Integer)) : dt.Columns.Add("KOL", GetType(Integer))
-            dt.Rows.Add("A1", 1, 1) : dt.Rows.Add("A3", 3, 1)
+            Dim dt = ScreensCServer.T("", {"SKC_SIFRA", "PLU", "KOL"}, {"A1", 1, 1}, {"A3", 3, 1})
             Dim r As New RMLabeleReport3x13(0, 1, "", False, True, dt, 1S)
             Dim t = r.RmIzvjestaji1.Tables("RobnoTablica")
             Assert.Equal({"A1", "A3"}, t.Rows.Cast(Of DataRow)().Select(Function(x) CStr(x("RMS_SIFRA"))).OrderBy(Function(x) x).ToArray())
@@ -340,9 +337,7 @@ Public Class JobsIspisTests
             {"3x8P2", Tuple.Create(24, CType(Function(d) New RMLabeleReport3x8P2(0, 1, "", True, False, d, 1S), Func(Of DataTable, Object)))},
             {"4x10U", Tuple.Create(40, CType(Function(d) New RMLabeleReport4x10U(0, 1, "", True, False, d, 1S), Func(Of DataTable, Object)))}}
         For Each izgled In izgledi
-            Dim dt As New DataTable
-            dt.Columns.Add("SKC_SIFRA") : dt.Columns.Add("PLU", GetType(Integer)) : dt.Columns.Add("KOL", GetType(Integer))
-            dt.Rows.Add("A1", 1, izgled.Value.Item1)
+            Dim dt = ScreensCServer.T("", {"SKC_SIFRA", "PLU", "KOL"}, {"A1", 1, izgled.Value.Item1})
             Dim r = izgled.Value.Item2(dt)
             Assert.True(izgled.Value.Item1 = r.DataSource.Tables(r.DataMember).Rows.Count, izgled.Key & " labels")
             r.CreateDocument()
@@ -357,14 +352,9 @@ Public Class JobsIspisTests
     Public Sub ListLabelsOfArticlesWithoutAPluEachGetTheirLabel()
         Pokreni(JobsAlatiTests.Podaci())
         JobsAlatiTests.Sifre()
-        Assert.True(SacekajDok(Function() classCjenovnik.cacheSkladCijene IsNot Nothing AndAlso classCjenovnik.cacheSkladCijene.Rows.Find(New Object() {1, "A1"}) IsNot Nothing))
-        Dim c = classCjenovnik.cacheSkladCijene.NewRow()
-        c("SKC_SKLADISTE") = 1 : c("SKC_SIFRA") = "A3" : c("SKC_CIJENABEZ") = 20 : c("SKC_CIJENASA") = 23.4 : c("ART_NAZIV") = "Kutija" : c("ART_JM") = "kom"
-        classCjenovnik.cacheSkladCijene.Rows.Add(c)
+        Dim c = A3UCjenovniku()
         Try
-            Dim dt As New DataTable
-            dt.Columns.Add("SKC_SIFRA") : dt.Columns.Add("PLU", GetType(Integer)) : dt.Columns.Add("KOL", GetType(Integer))
-            dt.Rows.Add("A1", 0, 1) : dt.Rows.Add("A3", 0, 1)
+            Dim dt = ScreensCServer.T("", {"SKC_SIFRA", "PLU", "KOL"}, {"A1", 0, 1}, {"A3", 0, 1})
             Dim r As New RMLabeleReport3x8EUR2(0, 1, "", False, False, dt, 1S)
             Dim t = r.RmIzvjestaji1.Tables("RobnoTablica")
             Assert.Single(t.Select("RMS_SIFRA = 'A1'"))
@@ -381,27 +371,17 @@ Public Class JobsIspisTests
     Public Sub PackageLabelsGiveOneLabelAPackage()
         Dim folder = JobsAlatiTests.Podaci()
         Dim robno As New DataSet("Robno")
-        Dim zag = robno.Tables.Add("tblRMZag")
-        zag.Columns.Add("RMZ_ID", GetType(Integer)) : zag.Columns.Add("RMZ_VD", GetType(Integer)) : zag.Columns.Add("RMZ_SKLADISTE", GetType(Integer)) : zag.Columns.Add("RMZ_DOK") : zag.Columns.Add("RMZ_TKM")
-        zag.Rows.Add(1, 11, 1, "P-1", " ")
-        Dim sta = robno.Tables.Add("tblRMSta")
-        sta.Columns.Add("RMS_ID", GetType(Integer)) : sta.Columns.Add("RMZ_ID", GetType(Integer)) : sta.Columns.Add("RMS_SIFRA") : sta.Columns.Add("RMS_UNESENIBARKOD")
-        For Each k In {"RMS_ULAZ", "RMS_IZLAZ", "RMS_VPC", "RMS_MPC", "RMS_ZAVISNI_NIV"}
-            sta.Columns.Add(k, GetType(Decimal))
-        Next
-        sta.Rows.Add(1, 1, "A1", "", 10D, 0D, 10D, 11.7D, 0D)
+        robno.Tables.Add(ScreensCServer.T("tblRMZag", {"RMZ_ID", "RMZ_VD", "RMZ_SKLADISTE", "RMZ_DOK", "RMZ_TKM"}, {1, 11, 1, "P-1", " "}))
+        robno.Tables.Add(ScreensCServer.T("tblRMSta", {"RMS_ID", "RMZ_ID", "RMS_SIFRA", "RMS_UNESENIBARKOD", "RMS_ULAZ", "RMS_IZLAZ", "RMS_VPC", "RMS_MPC", "RMS_ZAVISNI_NIV"},
+                                          {1, 1, "A1", "", 10D, 0D, 10D, 11.7D, 0D}))
         robno.WriteXml(Path.Combine(folder, "Robno.xml"), XmlWriteMode.WriteSchema)
         Dim artikli As New DataSet("Artikli")
-        Dim art = artikli.Tables.Add("tblArtikli")
-        art.Columns.Add("ART_SIFRA") : art.Columns.Add("ART_NAZIV") : art.Columns.Add("ART_JM") : art.Columns.Add("ART_PAKOVANJE", GetType(Decimal))
-        art.Rows.Add("A1", "Mlijeko", "l", 4D)
+        artikli.Tables.Add(ScreensCServer.T("tblArtikli", {"ART_SIFRA", "ART_NAZIV", "ART_JM", "ART_PAKOVANJE"}, {"A1", "Mlijeko", "l", 4D}))
         artikli.WriteXml(Path.Combine(folder, "Artikli.xml"), XmlWriteMode.WriteSchema)
         Pokreni(folder)
         Assert.Equal(3, New RMLabeleReport3x13(1, 1, "", False, True).RmIzvjestaji1.Tables("RobnoTablica").Rows.Count)
         Assert.Equal(3, New RMLabeleReport3x13(1, 1, "", True, True).RmIzvjestaji1.Tables("RobnoTablica").Rows.Count)
-        Dim dt As New DataTable
-        dt.Columns.Add("SKC_SIFRA") : dt.Columns.Add("PLU", GetType(Integer)) : dt.Columns.Add("KOL", GetType(Integer))
-        dt.Rows.Add("A1", 1, 2)
+        Dim dt = ScreensCServer.T("", {"SKC_SIFRA", "PLU", "KOL"}, {"A1", 1, 2})
         Assert.Equal(2, New RMLabeleReport3x13(0, 1, "", True, True, dt, 1S).RmIzvjestaji1.Tables("RobnoTablica").Rows.Count)
     End Sub
 
