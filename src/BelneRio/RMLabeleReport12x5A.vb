@@ -144,7 +144,7 @@ Public Class RMLabeleReport12x5A
             ' VB evaluates the For bound once, so rows imported inside the loop are not processed
             ' again.
             For i = 0 To ds.Tables(0).Rows.Count - 1
-                If ds.Tables(0).Rows(i).Item("RMS_ULAZ") + ds.Tables(0).Rows(i).Item("RMS_IZLAZ") <> 0D Then
+                If NullToNula(ds.Tables(0).Rows(i).Item("RMS_ULAZ")) + NullToNula(ds.Tables(0).Rows(i).Item("RMS_IZLAZ")) <> 0D Then
                     ' A package size of 0 is treated as 1 so the division below cannot fail.
                     If ds.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0D Then
                         ds.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
