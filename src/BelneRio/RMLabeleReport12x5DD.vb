@@ -151,7 +151,7 @@ Public Class RMLabeleReport12x5DD
             ' A VB For reads its end value once, so rows added by ImportRow are not visited again
             ' here.
             For i = 0 To dsSet1.Tables(0).Rows.Count - 1
-                If dsSet1.Tables(0).Rows(i)("RMS_ULAZ") + dsSet1.Tables(0).Rows(i)("RMS_IZLAZ") <> 0D Then
+                If NullToNula(dsSet1.Tables(0).Rows(i)("RMS_ULAZ")) + NullToNula(dsSet1.Tables(0).Rows(i)("RMS_IZLAZ")) <> 0D Then
                     If dsSet1.Tables(0).Rows(i)("ART_PAKOVANJE") = 0D Then
                         dsSet1.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
                     End If
