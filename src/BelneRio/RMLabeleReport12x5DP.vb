@@ -160,7 +160,7 @@ Public Class RMLabeleReport12x5DP
 
         If isPaketi Then
             For j = 0 To ds.Tables(0).Rows.Count - 1
-                If ds.Tables(0).Rows(j)("RMS_ULAZ") + ds.Tables(0).Rows(j)("RMS_IZLAZ") <> 0D Then
+                If NullToNula(ds.Tables(0).Rows(j)("RMS_ULAZ")) + NullToNula(ds.Tables(0).Rows(j)("RMS_IZLAZ")) <> 0D Then
                     If ds.Tables(0).Rows(j)("ART_PAKOVANJE") = 0D Then
                         ds.Tables(0).Rows(j)("ART_PAKOVANJE") = 1
                     End If
