@@ -122,7 +122,7 @@ Public Class RMLabeleReport13x5BA
             ' The end bound is read once, so rows appended by ImportRow are not expanded again.
             ' Twelve pieces in packages of 4 give u = 3, so two copies are added.
             For i = 0 To DS.Tables(0).Rows.Count - 1
-                If (DS.Tables(0).Rows(i)("RMS_ULAZ") + DS.Tables(0).Rows(i)("RMS_IZLAZ")) <> 0D Then
+                If (NullToNula(DS.Tables(0).Rows(i)("RMS_ULAZ")) + NullToNula(DS.Tables(0).Rows(i)("RMS_IZLAZ"))) <> 0D Then
                     ' A package size of zero is stored as 1 so that the division below cannot be
                     ' by zero.
                     If DS.Tables(0).Rows(i)("ART_PAKOVANJE") = 0D Then DS.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
