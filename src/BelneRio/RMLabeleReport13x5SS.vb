@@ -153,7 +153,7 @@ Public Class RMLabeleReport13x5SS
 
         If isPaketi Then
             For i = 0 To ds.Tables(0).Rows.Count - 1
-                If ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ") <> 0D Then
+                If NullToNula(ds.Tables(0).Rows(i)("RMS_ULAZ")) + NullToNula(ds.Tables(0).Rows(i)("RMS_IZLAZ")) <> 0D Then
                     ' A zero package would divide by zero in the count below.
                     If ds.Tables(0).Rows(i)("ART_PAKOVANJE") = 0D Then
                         ds.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
