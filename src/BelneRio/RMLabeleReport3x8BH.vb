@@ -146,7 +146,7 @@ Public Class RMLabeleReport3x8BH
             ' expanded again.
             For r = 0 To ds.Tables(0).Rows.Count - 1
                 Dim n, ii, zbroj As Integer
-                If ds.Tables(0).Rows(r)("RMS_ULAZ") + ds.Tables(0).Rows(r)("RMS_IZLAZ") <> 0 Then
+                If NullToNula(ds.Tables(0).Rows(r)("RMS_ULAZ")) + NullToNula(ds.Tables(0).Rows(r)("RMS_IZLAZ")) <> 0 Then
                     If ds.Tables(0).Rows(r)("ART_PAKOVANJE") = 0 Then
                         ds.Tables(0).Rows(r)("ART_PAKOVANJE") = 1
                     End If
