@@ -221,7 +221,7 @@ Optional PopustPos As Decimal = 0)
                 '---------------------------------------------
                 'are u ovoj quantiti ..
                 '-----------------------------------------------
-                If dsLabele.Tables(0).Rows(i).Item("RMS_ULAZ") + dsLabele.Tables(0).Rows(i).Item("RMS_IZLAZ") <> 0D Then
+                If NullToNula(dsLabele.Tables(0).Rows(i).Item("RMS_ULAZ")) + NullToNula(dsLabele.Tables(0).Rows(i).Item("RMS_IZLAZ")) <> 0D Then
                     ' A zero pack size is set to 1 before the division below.
                     If dsLabele.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0D Then
                         dsLabele.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
