@@ -142,7 +142,7 @@ Public Class RMLabeleReport3x8FAIK
             ' The loop bound is read once, so copies appended by ImportRow are not expanded again
             ' here.
             For i = 0 To rFinal.Tables(0).Rows.Count - 1
-                If rFinal.Tables(0).Rows(i)("RMS_ULAZ") + rFinal.Tables(0).Rows(i)("RMS_IZLAZ") <> 0D Then
+                If NullToNula(rFinal.Tables(0).Rows(i)("RMS_ULAZ")) + NullToNula(rFinal.Tables(0).Rows(i)("RMS_IZLAZ")) <> 0D Then
                     If rFinal.Tables(0).Rows(i)("ART_PAKOVANJE") = 0D Then
                         rFinal.Tables(0).Rows(i)("ART_PAKOVANJE") = 1 ' ZA SLUCAJ MOGUCE GRESKE ILI TO NIJE ULAZA ILI PRIJEMA !!!!!!!!!!  ZA SLUCAJ DIVIDE by ZERO
                     End If
