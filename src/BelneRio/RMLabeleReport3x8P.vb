@@ -176,7 +176,7 @@ Public Class RMLabeleReport3x8P
 
         If isPaketi Then
             For i = 0 To ds.Tables(0).Rows.Count - 1
-                If ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ") <> 0D Then
+                If NullToNula(ds.Tables(0).Rows(i)("RMS_ULAZ")) + NullToNula(ds.Tables(0).Rows(i)("RMS_IZLAZ")) <> 0D Then
                     ' A zero package would divide by zero below, so it counts as 1.
                     If ds.Tables(0).Rows(i)("ART_PAKOVANJE") = 0D Then ds.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
 
