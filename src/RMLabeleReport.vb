@@ -136,7 +136,7 @@ Public Class RMLabeleReport
             ' 12, pack 4 gives 12/4 = 3 labels (2 copies). The quotient is rounded up, so 10/4 = 2.5
             ' gives 3 labels.
             For i1 = 0 To Ds.Tables(0).Rows.Count - 1
-                If (Ds.Tables(0).Rows(i1).Item("RMS_ULAZ") + Ds.Tables(0).Rows(i1).Item("RMS_IZLAZ")) <> 0D Then
+                If (NullToNula(Ds.Tables(0).Rows(i1).Item("RMS_ULAZ")) + NullToNula(Ds.Tables(0).Rows(i1).Item("RMS_IZLAZ"))) <> 0D Then
                     If Ds.Tables(0).Rows(i1).Item("ART_PAKOVANJE") = 0D Then
                         Ds.Tables(0).Rows(i1).Item("ART_PAKOVANJE") = 1
                     End If
