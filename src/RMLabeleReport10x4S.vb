@@ -151,7 +151,7 @@ Public Class RMLabeleReport10x4S
                 ' A VB For evaluates its end bound once. Copies appended to the table are not
                 ' visited again by this loop.
                 For i = 0 To DS.Tables(0).Rows.Count - 1
-                    If DS.Tables(0).Rows(i).Item("RMS_ULAZ") + DS.Tables(0).Rows(i).Item("RMS_IZLAZ") <> 0D Then
+                    If NullToNula(DS.Tables(0).Rows(i).Item("RMS_ULAZ")) + NullToNula(DS.Tables(0).Rows(i).Item("RMS_IZLAZ")) <> 0D Then
                         If DS.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0D Then DS.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
                         ' Labels = (RMS_ULAZ + RMS_IZLAZ) / ART_PAKOVANJE, rounded up to an Integer,
                         ' e.g. 24 / 6 = 4: the original row plus 3 copies. A count of 1 or less
