@@ -155,7 +155,7 @@ Public Class RMLabeleReport12x5
             ' are never repeated again. Example: inward plus outward of 12 with a package of 4
             ' gives 3 labels, the original row and 2 copies.
             For r = 0 To myDataSet.Tables(0).Rows.Count - 1
-                If (myDataSet.Tables(0).Rows(r)("RMS_ULAZ") + myDataSet.Tables(0).Rows(r)("RMS_IZLAZ")) <> 0 Then
+                If (NullToNula(myDataSet.Tables(0).Rows(r)("RMS_ULAZ")) + NullToNula(myDataSet.Tables(0).Rows(r)("RMS_IZLAZ"))) <> 0 Then
                     ' A zero package is set to 1, so the label count becomes the plain quantity.
                     If myDataSet.Tables(0).Rows(r)("ART_PAKOVANJE") = 0 Then myDataSet.Tables(0).Rows(r)("ART_PAKOVANJE") = 1
                     ' The count starts at 2 because the original row is already the first label. A
