@@ -165,7 +165,7 @@ Public Class RMLabeleReport12x5BRB
         ' result is rounded up, so 10 / 4 gives 3.
         If isPaketi Then
             For i = 0 To S.Tables(0).Rows.Count - 1
-                If (S.Tables(0).Rows(i).Item("RMS_ULAZ") + S.Tables(0).Rows(i).Item("RMS_IZLAZ")) <> 0D Then
+                If (NullToNula(S.Tables(0).Rows(i).Item("RMS_ULAZ")) + NullToNula(S.Tables(0).Rows(i).Item("RMS_IZLAZ"))) <> 0D Then
                     If S.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0D Then
                         S.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
                     End If
