@@ -135,7 +135,7 @@ Public Class RMLabeleReport12x5DK
 
         If isPaketi = True Then
             For i = 0 To DS.Tables(0).Rows.Count - 1 Step 1
-                If DS.Tables(0).Rows(i)("RMS_ULAZ") + DS.Tables(0).Rows(i)("RMS_IZLAZ") <> 0 Then
+                If NullToNula(DS.Tables(0).Rows(i)("RMS_ULAZ")) + NullToNula(DS.Tables(0).Rows(i)("RMS_IZLAZ")) <> 0 Then
                     ' Treats a packaging of zero as one, so the division above never divides by
                     ' zero.
                     If DS.Tables(0).Rows(i)("ART_PAKOVANJE") = 0 Then DS.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
