@@ -204,7 +204,7 @@ Public Class RMLabeleReport12x5DM
             ' The loop's upper bound is fixed when the loop starts, so copies appended by
             ' ImportRow are not expanded again inside this loop.
             For nI = 0 To mDataSet.Tables(0).Rows.Count - 1
-                If mDataSet.Tables(0).Rows(nI)("RMS_ULAZ") + mDataSet.Tables(0).Rows(nI)("RMS_IZLAZ") <> 0D Then
+                If NullToNula(mDataSet.Tables(0).Rows(nI)("RMS_ULAZ")) + NullToNula(mDataSet.Tables(0).Rows(nI)("RMS_IZLAZ")) <> 0D Then
                     ' A package size of 0 is set to 1 so the division below cannot divide by zero.
                     If mDataSet.Tables(0).Rows(nI)("ART_PAKOVANJE") = 0D Then
                         mDataSet.Tables(0).Rows(nI)("ART_PAKOVANJE") = 1
