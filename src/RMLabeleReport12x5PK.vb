@@ -140,7 +140,7 @@ Public Class RMLabeleReport12x5PK
 
         If (isPaketi) Then
             For i = 0 To IZVJESTAJI1.Tables(0).Rows.Count - 1
-                If ((IZVJESTAJI1.Tables(0).Rows(i).Item("RMS_ULAZ") + IZVJESTAJI1.Tables(0).Rows(i).Item("RMS_IZLAZ")) <> 0D) Then
+                If ((NullToNula(IZVJESTAJI1.Tables(0).Rows(i).Item("RMS_ULAZ")) + NullToNula(IZVJESTAJI1.Tables(0).Rows(i).Item("RMS_IZLAZ"))) <> 0D) Then
                     If (IZVJESTAJI1.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0D) Then
                         IZVJESTAJI1.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
                     End If
