@@ -155,7 +155,7 @@ Public Class RMLabeleReport13x5
             ' For example, RMS_ULAZ 24, RMS_IZLAZ 0 and ART_PAKOVANJE 6 give 24/6 = 4 labels: the
             ' row plus 3 copies.
             For i = 0 To DS.Tables(0).Rows.Count - 1
-                If DS.Tables(0).Rows(i)("RMS_ULAZ") + DS.Tables(0).Rows(i)("RMS_IZLAZ") <> 0D Then
+                If NullToNula(DS.Tables(0).Rows(i)("RMS_ULAZ")) + NullToNula(DS.Tables(0).Rows(i)("RMS_IZLAZ")) <> 0D Then
                     ' A zero package is treated as 1 so the count can be divided by it.
                     If DS.Tables(0).Rows(i)("ART_PAKOVANJE") = 0D Then DS.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
                     Dim broj As Integer = CInt(Math.Ceiling(CInt(DS.Tables(0).Rows(i)("RMS_ULAZ") + DS.Tables(0).Rows(i)("RMS_IZLAZ")) / DS.Tables(0).Rows(i)("ART_PAKOVANJE")))
