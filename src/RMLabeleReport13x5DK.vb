@@ -158,7 +158,7 @@ Public Class RMLabeleReport13x5DK
         If isPaketi Then
             For i = 0 To ds.Tables(0).Rows.Count - 1
                 ' Rows with a zero quantity are not copied, but they still print one label.
-                If ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ") <> 0 Then
+                If NullToNula(ds.Tables(0).Rows(i)("RMS_ULAZ")) + NullToNula(ds.Tables(0).Rows(i)("RMS_IZLAZ")) <> 0 Then
                     ' A package size of 0 is treated as 1 so the division above cannot be by zero.
                     If ds.Tables(0).Rows(i)("ART_PAKOVANJE") = 0 Then
                         ds.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
