@@ -161,7 +161,7 @@ Public Class RMLabeleReport13x5EM
             ' The bound is read once, so rows that ImportRow appends are not expanded again in
             ' this loop.
             For i = 0 To ds.Tables(0).Rows.Count - 1
-                If (ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ")) <> 0 Then
+                If (NullToNula(ds.Tables(0).Rows(i)("RMS_ULAZ")) + NullToNula(ds.Tables(0).Rows(i)("RMS_IZLAZ"))) <> 0 Then
                     ' A zero pack size would divide by zero below. Setting it to 1 gives one label
                     ' per unit.
                     If ds.Tables(0).Rows(i)("ART_PAKOVANJE") = 0 Then
