@@ -139,7 +139,7 @@ Public Class RMLabeleReport13x5EUR2
             ' end and are not expanded again. Label count is (ULAZ+IZLAZ)/PAKOVANJE rounded up,
             ' e.g. 24/6 gives 4 labels, 27/6 = 4.5 gives 5, 33/6 = 5.5 gives 6.
             For i = 0 To Izvjestaji1.Tables(0).Rows.Count - 1
-                If Izvjestaji1.Tables(0).Rows(i)("RMS_ULAZ") + Izvjestaji1.Tables(0).Rows(i)("RMS_IZLAZ") <> 0D Then
+                If NullToNula(Izvjestaji1.Tables(0).Rows(i)("RMS_ULAZ")) + NullToNula(Izvjestaji1.Tables(0).Rows(i)("RMS_IZLAZ")) <> 0D Then
                     If Izvjestaji1.Tables(0).Rows(i)("ART_PAKOVANJE") = 0D Then Izvjestaji1.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
                     Dim paket As Integer = CInt(Math.Ceiling(CInt(Izvjestaji1.Tables(0).Rows(i)("RMS_ULAZ") + Izvjestaji1.Tables(0).Rows(i)("RMS_IZLAZ")) / Izvjestaji1.Tables(0).Rows(i)("ART_PAKOVANJE")))
                     ' One label already exists, so copies start at 2. A result of 1 or less adds
