@@ -112,7 +112,7 @@ Public Class RMLabeleReport1x12
             ' The loop bound is read once, so copies appended here are not expanded again in this
             ' loop.
             For i = 0 To ds.Tables(0).Rows.Count - 1
-                If (ds.Tables(0).Rows(i).Item("RMS_ULAZ") + ds.Tables(0).Rows(i).Item("RMS_IZLAZ")) <> 0D Then
+                If (NullToNula(ds.Tables(0).Rows(i).Item("RMS_ULAZ")) + NullToNula(ds.Tables(0).Rows(i).Item("RMS_IZLAZ"))) <> 0D Then
                     ' A zero package size is treated as 1 so the division cannot fail.
                     If ds.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0D Then ds.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
                     ' Starting at 2 counts the original row as the first label. For example, 10
