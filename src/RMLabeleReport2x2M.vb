@@ -113,7 +113,7 @@ Public Class RMLabeleReport2x2M
         Dim ii As Integer
         If isPaketi Then
             For index = 0 To DS.Tables(0).Rows.Count - 1
-                If DS.Tables(0).Rows(index)("RMS_ULAZ") + DS.Tables(0).Rows(index)("RMS_IZLAZ") <> 0 Then
+                If NullToNula(DS.Tables(0).Rows(index)("RMS_ULAZ")) + NullToNula(DS.Tables(0).Rows(index)("RMS_IZLAZ")) <> 0 Then
                     ' A zero package size becomes 1 so the division below cannot fail.
                     If DS.Tables(0).Rows(index)("ART_PAKOVANJE") = 0 Then DS.Tables(0).Rows(index)("ART_PAKOVANJE") = 1
                     ' ImportRow adds copies after the original, giving
