@@ -442,7 +442,7 @@ Public Class RMLabeleReport3x8Bar
             For Z = 0 To NS.Tables(0).Rows.Count - 1
                 ' Rows with zero quantity keep a single label. A package of 0 is set to 1 so the
                 ' division below cannot fail.
-                If NS.Tables(0).Rows(Z).Item("RMS_ULAZ") + NS.Tables(0).Rows(Z).Item("RMS_IZLAZ") <> 0D Then
+                If NullToNula(NS.Tables(0).Rows(Z).Item("RMS_ULAZ")) + NullToNula(NS.Tables(0).Rows(Z).Item("RMS_IZLAZ")) <> 0D Then
                     If NS.Tables(0).Rows(Z).Item("ART_PAKOVANJE") = 0D Then NS.Tables(0).Rows(Z).Item("ART_PAKOVANJE") = 1
                     ' The row itself is the first label, so the loop starts at 2. For example, a
                     ' quantity of 12 with a package of 4 gives 3 labels, which is 2 copies added.
