@@ -140,7 +140,7 @@ Public Class RMLabeleReport3x8DC2
         ' as 1. The loop limit is read once, so appended copies are not expanded again.
         If isPaketi Then
             For index = 0 To ds.Tables(0).Rows.Count - 1
-                If ds.Tables(0).Rows(index).Item("RMS_ULAZ") + ds.Tables(0).Rows(index).Item("RMS_IZLAZ") <> 0 Then
+                If NullToNula(ds.Tables(0).Rows(index).Item("RMS_ULAZ")) + NullToNula(ds.Tables(0).Rows(index).Item("RMS_IZLAZ")) <> 0 Then
                     If ds.Tables(0).Rows(index).Item("ART_PAKOVANJE") = 0 Then ds.Tables(0).Rows(index).Item("ART_PAKOVANJE") = 1
                     For i As Integer = 2 To CInt(Math.Ceiling(CInt(ds.Tables(0).Rows(index).Item("RMS_ULAZ") + ds.Tables(0).Rows(index).Item("RMS_IZLAZ")) / ds.Tables(0).Rows(index).Item("ART_PAKOVANJE")))
                         ds.Tables(0).ImportRow(ds.Tables(0).Rows(index))
