@@ -149,7 +149,7 @@ Public Class RMLabeleReport3x8E
         If isPaketi Then
             'svaki red u tabelu minimalno onoliko puta koliko iznosi Pakovanje artikla
             For i = 0 To ds.Tables(0).Rows.Count - 1
-                If ds.Tables(0).Rows(i).Item("RMS_ULAZ") + ds.Tables(0).Rows(i).Item("RMS_IZLAZ") <> 0D Then
+                If NullToNula(ds.Tables(0).Rows(i).Item("RMS_ULAZ")) + NullToNula(ds.Tables(0).Rows(i).Item("RMS_IZLAZ")) <> 0D Then
                     ' Zero packaging becomes 1 so the division below cannot be by zero.
                     If ds.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0D Then
                         ds.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
