@@ -138,7 +138,7 @@ Public Class RMLabeleReport3x8EA
         ' expanded again.
         If isPaketi Then
             For i As Integer = 0 To Ds1.Tables(0).Rows.Count - 1
-                If Ds1.Tables(0).Rows(i).Item("RMS_ULAZ") + Ds1.Tables(0).Rows(i).Item("RMS_IZLAZ") <> 0 Then
+                If NullToNula(Ds1.Tables(0).Rows(i).Item("RMS_ULAZ")) + NullToNula(Ds1.Tables(0).Rows(i).Item("RMS_IZLAZ")) <> 0 Then
                     If Ds1.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0 Then Ds1.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
                     Dim JedinicaPakovanja As Integer = CInt(Math.Ceiling(CInt(Ds1.Tables(0).Rows(i).Item("RMS_ULAZ") + Ds1.Tables(0).Rows(i).Item("RMS_IZLAZ")) / (Ds1.Tables(0).Rows(i).Item("ART_PAKOVANJE"))))
                     For j As Integer = 2 To JedinicaPakovanja
