@@ -122,7 +122,7 @@ Public Class RMLabeleReport3x8F
 
         If isPaketi Then
             For i As Integer = 0 To myDS.Tables(0).Rows.Count - 1
-                If myDS.Tables(0).Rows(i).Item("RMS_ULAZ") + myDS.Tables(0).Rows(i).Item("RMS_IZLAZ") <> 0 Then
+                If NullToNula(myDS.Tables(0).Rows(i).Item("RMS_ULAZ")) + NullToNula(myDS.Tables(0).Rows(i).Item("RMS_IZLAZ")) <> 0 Then
                     If myDS.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0 Then myDS.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
                     ' The loop starts at 2 because the original row is already the first label.
                     ' For example, ULAZ 12 + IZLAZ 0 with PAKOVANJE 4 gives 3 labels, which is 2
