@@ -130,7 +130,7 @@ Public Class RMLabeleReport3x8K
             Dim i As Integer, j As Integer, Pakovanja As Integer
             'Dodaj nove redove
             For i = 0 To ds1.Tables(0).Rows.Count - 1
-                If (ds1.Tables(0).Rows(i)("RMS_ULAZ") + ds1.Tables(0).Rows(i)("RMS_IZLAZ")) <> 0 Then
+                If (NullToNula(ds1.Tables(0).Rows(i)("RMS_ULAZ")) + NullToNula(ds1.Tables(0).Rows(i)("RMS_IZLAZ"))) <> 0 Then
                     ' A package of zero would divide by zero, so it is treated as a single piece.
                     If ds1.Tables(0).Rows(i)("ART_PAKOVANJE") = 0 Then ds1.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
                     ' Dividing with / gives a Double that is rounded up to the Integer: quantity 12
