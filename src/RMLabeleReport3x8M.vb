@@ -136,7 +136,7 @@ Public Class RMLabeleReport3x8M
         If isPaketi = True Then
             ' The loop bound is read once, so appended copies are not expanded again here.
             For i As Integer = 0 To dsIzvjestaji.Tables(0).Rows.Count - 1
-                If dsIzvjestaji.Tables(0).Rows(i).Item("RMS_ULAZ") + dsIzvjestaji.Tables(0).Rows(i).Item("RMS_IZLAZ") <> 0D Then
+                If NullToNula(dsIzvjestaji.Tables(0).Rows(i).Item("RMS_ULAZ")) + NullToNula(dsIzvjestaji.Tables(0).Rows(i).Item("RMS_IZLAZ")) <> 0D Then
                     If dsIzvjestaji.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0D Then dsIzvjestaji.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
                     Dim broj_in As Integer = CInt(Math.Ceiling(CInt(dsIzvjestaji.Tables(0).Rows(i).Item("RMS_ULAZ") + dsIzvjestaji.Tables(0).Rows(i).Item("RMS_IZLAZ")) / dsIzvjestaji.Tables(0).Rows(i).Item("ART_PAKOVANJE")))
                     For j = 2 To broj_in
