@@ -134,7 +134,7 @@ Public Class RMLabeleReport3x8MX
       ' The loop end is fixed when the loop starts, so rows appended by ImportRow are not expanded
       ' again.
       For t = 0 To d.Tables(0).Rows.Count - 1
-        If d.Tables(0).Rows(t)("RMS_ULAZ") + d.Tables(0).Rows(t)("RMS_IZLAZ") <> 0D Then
+        If NullToNula(d.Tables(0).Rows(t)("RMS_ULAZ")) + NullToNula(d.Tables(0).Rows(t)("RMS_IZLAZ")) <> 0D Then
           ' A zero package size would divide by zero below, so it is treated as 1.
           If d.Tables(0).Rows(t)("ART_PAKOVANJE") = 0D Then d.Tables(0).Rows(t)("ART_PAKOVANJE") = 1
           ' The original row already counts as one label, so copies start at 2. Example: 12 in
