@@ -162,7 +162,7 @@ Public Class RMLabeleReport3x8MXCode
             ' The upper bound is evaluated once, so copies appended by ImportRow are not visited
             ' again in this loop.
             For d = 0 To DS.Tables(0).Rows.Count - 1
-                If DS.Tables(0).Rows(d)("RMS_ULAZ") + DS.Tables(0).Rows(d)("RMS_IZLAZ") <> 0D Then
+                If NullToNula(DS.Tables(0).Rows(d)("RMS_ULAZ")) + NullToNula(DS.Tables(0).Rows(d)("RMS_IZLAZ")) <> 0D Then
                     ' A package of 0 is set to 1 so the division below cannot be by zero.
                     If DS.Tables(0).Rows(d)("ART_PAKOVANJE") = 0D Then
                         DS.Tables(0).Rows(d)("ART_PAKOVANJE") = 1
