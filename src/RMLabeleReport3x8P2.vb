@@ -186,7 +186,7 @@ Public Class RMLabeleReport3x8P2
             ' 2 copies.
             For i = 0 To DSIzvj.Tables(0).Rows.Count - 1
 
-                If DSIzvj.Tables(0).Rows(i)("RMS_ULAZ") + DSIzvj.Tables(0).Rows(i)("RMS_IZLAZ") <> 0D Then
+                If NullToNula(DSIzvj.Tables(0).Rows(i)("RMS_ULAZ")) + NullToNula(DSIzvj.Tables(0).Rows(i)("RMS_IZLAZ")) <> 0D Then
 
                     ' A packaging of 0 counts as 1, which avoids division by zero.
                     If DSIzvj.Tables(0).Rows(i)("ART_PAKOVANJE") = 0D Then DSIzvj.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
