@@ -133,7 +133,7 @@ Public Class RMLabeleReport3x8S
         If isPaketi = True Then
             For i As Integer = 0 To ds1.Tables(0).Rows.Count - 1
                 Dim iZaIspis As Integer
-                If ds1.Tables(0).Rows(i).Item("RMS_ULAZ") + ds1.Tables(0).Rows(i).Item("RMS_IZLAZ") = 0 Then Continue For
+                If NullToNula(ds1.Tables(0).Rows(i).Item("RMS_ULAZ")) + NullToNula(ds1.Tables(0).Rows(i).Item("RMS_IZLAZ")) = 0 Then Continue For
                 ' A zero pack size is changed to 1 so the division below cannot be by zero.
                 If ds1.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0 Then
                     ds1.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
