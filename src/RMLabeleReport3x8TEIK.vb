@@ -164,7 +164,7 @@ Public Class RMLabeleReport3x8TEIK
         ' again here.
         If isPaketi Then
             For i = 0 To ds.Tables(0).Rows.Count - 1
-                If (ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ")) <> 0 Then
+                If (NullToNula(ds.Tables(0).Rows(i)("RMS_ULAZ")) + NullToNula(ds.Tables(0).Rows(i)("RMS_IZLAZ"))) <> 0 Then
                     If ds.Tables(0).Rows(i)("ART_PAKOVANJE") = 0 Then
                         ds.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
                     End If
