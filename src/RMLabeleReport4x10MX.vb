@@ -127,7 +127,7 @@ Public Class RMLabeleReport4x10MX
         If isPaketi Then
             ' u slucaju da je koristena funkcija pakovanje i trebamo podijeliti na ista pakovanja
             For i = 0 To DS.Tables(0).Rows.Count - 1
-                If DS.Tables(0).Rows(i).Item("RMS_ULAZ") + DS.Tables(0).Rows(i).Item("RMS_IZLAZ") <> 0D Then
+                If NullToNula(DS.Tables(0).Rows(i).Item("RMS_ULAZ")) + NullToNula(DS.Tables(0).Rows(i).Item("RMS_IZLAZ")) <> 0D Then
                     If DS.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0D Then DS.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
                     ' Labels per row equal quantity over package size, rounded up. Example:
                     ' in 20 + out 4 with package 6 gives 24 / 6 = 4 labels; a zero package size is
