@@ -130,7 +130,7 @@ Public Class RMLabeleReport4x10U
             ' A VB For bound is read once, so copies appended by ImportRow are not expanded again
             ' here. With both flags set for a document, the quantity step below does not run.
             For i As Integer = 0 To DS.Tables(0).Rows.Count - 1
-                If (DS.Tables(0).Rows(i).Item("RMS_ULAZ") + DS.Tables(0).Rows(i).Item("RMS_IZLAZ")) <> 0D Then
+                If (NullToNula(DS.Tables(0).Rows(i).Item("RMS_ULAZ")) + NullToNula(DS.Tables(0).Rows(i).Item("RMS_IZLAZ"))) <> 0D Then
                     If DS.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0D Then DS.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
 
                     ' The quotient is rounded up: a quantity of 25 with package 10 gives 2.5, which
