@@ -148,7 +148,7 @@ Public Class RMLabeleReport4x7E
         ' the appended copies are not expanded again.
         If isPaketi Then
             For i As Integer = 0 To DS_Local.Tables(0).Rows.Count - 1
-                If DS_Local.Tables(0).Rows(i)("RMS_ULAZ") + DS_Local.Tables(0).Rows(i)("RMS_IZLAZ") <> 0 Then
+                If NullToNula(DS_Local.Tables(0).Rows(i)("RMS_ULAZ")) + NullToNula(DS_Local.Tables(0).Rows(i)("RMS_IZLAZ")) <> 0 Then
                     If DS_Local.Tables(0).Rows(i)("ART_PAKOVANJE") = 0 Then DS_Local.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
                     For j As Integer = 2 To CInt(Math.Ceiling(CInt(DS_Local.Tables(0).Rows(i)("RMS_ULAZ") + DS_Local.Tables(0).Rows(i)("RMS_IZLAZ")) / DS_Local.Tables(0).Rows(i)("ART_PAKOVANJE")))
                         DS_Local.Tables(0).ImportRow(DS_Local.Tables(0).Rows(i))
