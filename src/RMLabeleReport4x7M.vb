@@ -87,7 +87,7 @@ Public Class RMLabeleReport4x7M
             ' The upper bound is read once, so copies appended inside this loop are not expanded
             ' again.
             For i = 0 To ds.Tables(0).Rows.Count - 1
-                If ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ") <> 0.0D Then
+                If NullToNula(ds.Tables(0).Rows(i)("RMS_ULAZ")) + NullToNula(ds.Tables(0).Rows(i)("RMS_IZLAZ")) <> 0.0D Then
                     ' Setting a zero package size to 1 keeps the division below from failing.
                     If ds.Tables(0).Rows(i)("ART_PAKOVANJE") = 0.0D Then ds.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
                     ' The original row is the first label, so only N-1 copies are added. The
