@@ -110,7 +110,7 @@ Public Class RMLabeleReport4x8
             ' The row count is read once, so copies appended by ImportRow are not repeated again
             ' in this loop.
             For i As Integer = 0 To Izvjestaj1.Tables(0).Rows.Count - 1
-                If Izvjestaj1.Tables(0).Rows(i)("RMS_ULAZ") + Izvjestaj1.Tables(0).Rows(i)("RMS_IZLAZ") <> 0D Then
+                If NullToNula(Izvjestaj1.Tables(0).Rows(i)("RMS_ULAZ")) + NullToNula(Izvjestaj1.Tables(0).Rows(i)("RMS_IZLAZ")) <> 0D Then
                     If Izvjestaj1.Tables(0).Rows(i)("ART_PAKOVANJE") = 0D Then Izvjestaj1.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
                     ' The label count is the quantity over the package size, rounded up. For
                     ' example, 10 / 4 = 2.5 gives 3 labels, meaning the row plus two copies.
