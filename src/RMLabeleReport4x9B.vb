@@ -456,7 +456,7 @@ Public Class RMLabeleReport4x9B
         ' The row itself is the first label, which is why copies start at 2.
         If isPaketi Then
             For i = 0 To ds.Tables(0).Rows.Count - 1
-                If ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ") <> 0D Then
+                If NullToNula(ds.Tables(0).Rows(i)("RMS_ULAZ")) + NullToNula(ds.Tables(0).Rows(i)("RMS_IZLAZ")) <> 0D Then
                     ' A zero package size becomes 1 so the division below cannot be by zero.
                     If ds.Tables(0).Rows(i)("ART_PAKOVANJE") = 0D Then
                         ds.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
