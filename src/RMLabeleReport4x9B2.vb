@@ -140,7 +140,7 @@ Public Class RMLabeleReport4x9B2
             ' The end bound is evaluated once, so copies appended by ImportRow are not expanded
             ' again in this loop.
             For i = 0 To Izvjestaji.Tables(0).Rows.Count - 1
-                If Izvjestaji.Tables(0).Rows(i).Item("RMS_ULAZ") + Izvjestaji.Tables(0).Rows(i).Item("RMS_IZLAZ") <> 0D Then
+                If NullToNula(Izvjestaji.Tables(0).Rows(i).Item("RMS_ULAZ")) + NullToNula(Izvjestaji.Tables(0).Rows(i).Item("RMS_IZLAZ")) <> 0D Then
                     ' A package of zero is treated as 1 to avoid dividing by zero.
                     If Izvjestaji.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0D Then Izvjestaji.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
                     ' Labels per row are quantity divided by package, for example 24 / 6 = 4: the
