@@ -160,7 +160,7 @@ Public Class RMLabeleReport4x9E
             ' The VB For bound is read once, so the rows imported below are not expanded again.
             For I As Integer = 0 To ds.Tables(0).Rows.Count - 1
 
-                If ds.Tables(0).Rows(I)!RMS_ULAZ + ds.Tables(0).Rows(I)!RMS_IZLAZ <> 0D Then
+                If NullToNula(ds.Tables(0).Rows(I)!RMS_ULAZ) + NullToNula(ds.Tables(0).Rows(I)!RMS_IZLAZ) <> 0D Then
 
                     If ds.Tables(0).Rows(I)!ART_PAKOVANJE = 0D Then
                         'RMS_Ulaz ce u principu biti 0, a na aspx strani cemo pri entry-ju dodavati sa osnovnim pakovanjem
