@@ -135,7 +135,7 @@ Public Class RMLabeleReport4x9M
             ' The loop end is fixed when the loop starts, so rows appended by ImportRow are not
             ' expanded again in this pass.
             For I = 0 To pDataSet.Tables(0).Rows.Count - 1
-                If pDataSet.Tables(0).Rows(I).Item("RMS_ULAZ") + pDataSet.Tables(0).Rows(I).Item("RMS_IZLAZ") <> 0D Then
+                If NullToNula(pDataSet.Tables(0).Rows(I).Item("RMS_ULAZ")) + NullToNula(pDataSet.Tables(0).Rows(I).Item("RMS_IZLAZ")) <> 0D Then
                     ' This replaces a zero package size so the division below cannot divide by
                     ' zero.
                     If pDataSet.Tables(0).Rows(I).Item("ART_PAKOVANJE") = 0D Then pDataSet.Tables(0).Rows(I).Item("ART_PAKOVANJE") = 1
