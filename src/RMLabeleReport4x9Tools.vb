@@ -113,7 +113,7 @@ Public Class RMLabeleReport4x9Tools
             ' The loop bound is read once, so copies appended by ImportRow are not expanded again
             ' in this loop.
             For i As Integer = 0 To ds.Tables(0).Rows.Count - 1
-                If ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ") <> 0 Then
+                If NullToNula(ds.Tables(0).Rows(i)("RMS_ULAZ")) + NullToNula(ds.Tables(0).Rows(i)("RMS_IZLAZ")) <> 0 Then
                     If ds.Tables(0).Rows(i)("ART_PAKOVANJE") = 0 Then ds.Tables(0).Rows(i)("ART_PAKOVANJE") = 1
                     ukupno = ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ")
                     ' Dividing gives a Double, which is rounded up. With 5 units and a package of 2
