@@ -138,7 +138,7 @@ Public Class RMLabeleReport7x27P
         If isPaketi Then
             ' The upper bound is read once, so appended copies are not expanded again.
             For i = 0 To DS.Tables(0).Rows.Count - 1
-                If DS.Tables(0).Rows(i).Item("RMS_ULAZ") + DS.Tables(0).Rows(i).Item("RMS_IZLAZ") <> 0D Then
+                If NullToNula(DS.Tables(0).Rows(i).Item("RMS_ULAZ")) + NullToNula(DS.Tables(0).Rows(i).Item("RMS_IZLAZ")) <> 0D Then
                     ' A zero package size would divide by zero; it counts as 1.
                     If DS.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0D Then DS.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
                     ' Example: inputs 25 and 0 with package size 6 give 25 / 6 rounded up, 5 labels.
