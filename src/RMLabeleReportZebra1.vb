@@ -247,7 +247,7 @@ Public Class RMLabeleReportZebra1
             ' hence j starts at 2. Example: ULAZ 12, IZLAZ 0, PAKOVANJE 4 gives 12 / 4 = 3, so two
             ' copies are added and three labels print.
             For i = 0 To DS.Tables(0).Rows.Count - 1
-                If DS.Tables(0).Rows(i).Item("RMS_ULAZ") + DS.Tables(0).Rows(i).Item("RMS_IZLAZ") <> 0D Then
+                If NullToNula(DS.Tables(0).Rows(i).Item("RMS_ULAZ")) + NullToNula(DS.Tables(0).Rows(i).Item("RMS_IZLAZ")) <> 0D Then
                     ' A package size of 0 is treated as 1 so the division below cannot fail.
                     If DS.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0D Then DS.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
                     For j = 2 To CInt(Math.Ceiling(CInt(DS.Tables(0).Rows(i).Item("RMS_ULAZ") + DS.Tables(0).Rows(i).Item("RMS_IZLAZ")) / DS.Tables(0).Rows(i).Item("ART_PAKOVANJE")))
