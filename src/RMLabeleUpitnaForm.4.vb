@@ -299,7 +299,7 @@ Partial Public Class RMLabeleUpitnaForm
             ' The upper bound is read once when the loop starts, so the copies appended by
             ' ImportRow are not expanded again.
             For n = 0 To DS.Tables(0).Rows.Count - 1
-                If DS.Tables(0).Rows(n).Item("RMS_ULAZ") + DS.Tables(0).Rows(n).Item("RMS_IZLAZ") <> 0D Then
+                If NullToNula(DS.Tables(0).Rows(n).Item("RMS_ULAZ")) + NullToNula(DS.Tables(0).Rows(n).Item("RMS_IZLAZ")) <> 0D Then
                     ' A package size of zero is treated as 1 so that the division below cannot
                     ' fail.
                     If DS.Tables(0).Rows(n).Item("ART_PAKOVANJE") = 0D Then DS.Tables(0).Rows(n).Item("ART_PAKOVANJE") = 1
