@@ -123,7 +123,7 @@ Public Class RMLabeleReport4x9BD
         Dim iKoliko As Integer
         If isPaketi Then
             For i = 0 To ds.Tables(0).Rows.Count - 1
-                If ds.Tables(0).Rows(i).Item("RMS_ULAZ") + ds.Tables(0).Rows(i).Item("RMS_IZLAZ") <> 0D Then
+                If NullToNula(ds.Tables(0).Rows(i).Item("RMS_ULAZ")) + NullToNula(ds.Tables(0).Rows(i).Item("RMS_IZLAZ")) <> 0D Then
                     ' A zero package would divide by zero below, so it is treated as one.
                     If ds.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0D Then ds.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
                     ' The / division gives a Double that is rounded up: 10 units in packs of 4
