@@ -23,9 +23,11 @@ Public Class RMObracunCarinskihDadzbinaReport
                 Exit Sub
             End If
         Catch ex1 As Net.WebException
+            serviss.Abort()
             GlobalWebServiceMessage()
             Exit Sub
         Catch ex2 As Exception
+            serviss.Abort()
             GlobalServiceMessage("RMObracunCarinskihDadzbinaReport", ex2.ToString)
             Exit Sub
         End Try
@@ -48,8 +50,10 @@ Public Class RMObracunCarinskihDadzbinaReport
 
         ' Bindings use the DTDADZBINE data member, so the service's first table must carry that
         ' name. A copy is added because a DataTable can belong to only one DataSet.
-        RmIzvjestaji1.Tables.Clear()
-        RmIzvjestaji1.Tables.Add(ds.Tables(0).Copy)
+        If ds.Tables.Count > 0 Then
+            RmIzvjestaji1.Tables.Clear()
+            RmIzvjestaji1.Tables.Add(ds.Tables(0).Copy)
+        End If
 
     End Sub
 
