@@ -21,6 +21,8 @@ Public Class RMOstaliDokReport
             CloudRMClient.Close()
         Catch ex As Exception
             modPomocneFunkcije.GlobalServiceMessage("RMOstaliDokReport", ex.ToString)
+            CloudRMClient.Abort()
+            Return
         End Try
 
         ' The layout binds only the RMS_ULAZ columns, so issued quantities and values are copied
