@@ -204,7 +204,7 @@ Partial Class RMOstaliDokReport2
         Me.PageHeader.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.lblNCP, Me.lblIznos2, Me.lblSifraP, Me.lblRbrP, Me.lblNazivP, Me.lblUlazP})
         Me.PageHeader.HeightF = 62.50163!
         Me.PageHeader.Name = "PageHeader"
-        Me.PageHeader.PrintOn = DevExpress.XtraReports.UI.PrintOnPages.NotWithReportFooter
+        Me.PageHeader.PrintOn = DevExpress.XtraReports.UI.PrintOnPages.NotWithReportHeader
         '
         'lblNCP
         '
