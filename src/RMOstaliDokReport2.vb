@@ -32,7 +32,9 @@ Public Class RMOstaliDokReport2
 
             BL_Service.Close()
         Catch ex As Exception
+            BL_Service.Abort()
             GlobalServiceMessage("RMOstaliDokReport", ex.ToString)
+            Exit Sub
         End Try
 
         ' When printing as outgoing, the outgoing quantity and value columns are copied over the
