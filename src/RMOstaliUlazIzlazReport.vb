@@ -26,12 +26,15 @@ Public Class RMOstaliUlazIzlazReport
             ws.Close()
 
         Catch ex As Exception
+            ws.Abort()
             GlobalServiceMessage("RMOstaliDokReport", ex.ToString)
         End Try
-        RmIzvjestaji1.Tables.Clear()
-        ' A DataTable can belong to only one DataSet, so it is copied. The name must stay
-        ' RobnoTablica because the report's DataMember and every binding use it.
-        RmIzvjestaji1.Tables.Add(reportDs.Tables("RobnoTablica").Copy)
+        If reportDs.Tables.Contains("RobnoTablica") Then
+            RmIzvjestaji1.Tables.Clear()
+            ' A DataTable can belong to only one DataSet, so it is copied. The name must stay
+            ' RobnoTablica because the report's DataMember and every binding use it.
+            RmIzvjestaji1.Tables.Add(reportDs.Tables("RobnoTablica").Copy)
+        End If
         reportDs.Dispose()
         FixedResursi()
         txtTitle.Text = Naslov
