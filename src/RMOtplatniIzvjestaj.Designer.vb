@@ -558,7 +558,7 @@ Partial Class RMOtplatniIzvjestaj
         Me.GroupFooter1.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrLabel14, Me.fldSumRazlika, Me.XrLabel12, Me.XrLabel11})
         Me.GroupFooter1.HeightF = 22.0!
         Me.GroupFooter1.Name = "GroupFooter1"
-        Me.GroupFooter1.PageBreak = DevExpress.XtraReports.UI.PageBreak.BeforeBandExceptFirstEntry
+        Me.GroupFooter1.PageBreak = DevExpress.XtraReports.UI.PageBreak.AfterBandExceptLastEntry
         '
         'XrLabel14
         '
