@@ -56,9 +56,11 @@ Public Class RMOtpremnica
             rtData = WebClient.PrintFaktura(gFirmaGUID, FazID, fszParSortBy).Tables(0).Copy()
             WebClient.Close()
         Catch ex As System.Net.WebException
+            WebClient.Abort()
             GlobalWebServiceMessage()
             Exit Sub
         Catch ex As Exception
+            WebClient.Abort()
             GlobalServiceMessage("RMOtpremnica", ex.ToString)
             Exit Sub
         End Try
@@ -197,8 +199,7 @@ Public Class RMOtpremnica
         Next
 
 
-        ' The volume line depends on the mass total too, so it is hidden whenever net mass sums to
-        ' zero.
+        ' The volume line shows when either the mass or the volume total is not zero.
         If decSumaMasa <> 0 Then
 
             Dim stdSumaMasa As String = ""
@@ -209,7 +210,11 @@ Public Class RMOtpremnica
             stdSumaMasa = stdSumaMasa & FormatNumber(CObj(decSumaMasa), 5) & " / " & FormatNumber(CObj(decSumaMasaBrutto), 5)
 
             Me.fldSumaMase.Text = stdSumaMasa
+        Else
+            Me.fldSumaMase.Visible = False
+        End If
 
+        If decSumaMasa <> 0 Or decSumaZapremine <> 0 Then
             '+++++++++++++++++++++++++++++++++++++++++++++
             Dim stdSumaZapremine As String = ""
             stdSumaZapremine = LR(557) & " " & LR(1779).ToLower & ":" 'Ukupna zapremina
@@ -220,7 +225,6 @@ Public Class RMOtpremnica
 
         Else
 
-            Me.fldSumaMase.Visible = False
             Me.fldSumaZapremine.Visible = False
         End If
 
@@ -332,7 +336,7 @@ Public Class RMOtpremnica
         End If
 
         'VOZAC
-        If NullToPrazno(rtData.Rows(0).Item("VOZAC")) <> "" Then
+        If rtData.Rows.Count > 0 AndAlso NullToPrazno(rtData.Rows(0).Item("VOZAC")) <> "" Then
             Dim pPartener As New classPartneri(CStr(rtData.Rows(0).Item("VOZAC")))
             VozacNaziv = NullToPrazno(pPartener.Naziv)
             pPartener.Dispose()
@@ -343,14 +347,14 @@ Public Class RMOtpremnica
         End If
 
         'NARUDZBA_BROJ
-        If NullToPrazno(rtData.Rows(0).Item("NARUDZBA_BROJ")) <> "" Then
+        If rtData.Rows.Count > 0 AndAlso NullToPrazno(rtData.Rows(0).Item("NARUDZBA_BROJ")) <> "" Then
             Me.lblNarudzba.Text = rtData.Rows(0).Item("NARUDZBA_BROJ")
         Else
             Me.lblNarudzba.Text = ""
         End If
 
         'UGOVOR
-        If NullToPrazno(rtData.Rows(0).Item("UGOVOR")) <> "" Then
+        If rtData.Rows.Count > 0 AndAlso NullToPrazno(rtData.Rows(0).Item("UGOVOR")) <> "" Then
             Me.lblUgovor.Text = rtData.Rows(0).Item("UGOVOR")
         Else
             Me.lblUgovor.Text = ""
@@ -364,7 +368,7 @@ Public Class RMOtpremnica
         End If
 
         For i As Integer = 0 To rtData.Rows.Count - 1
-            If Not IsDBNull(rtData.Rows(i).Item("BR2")) Then
+            If Not Custa AndAlso Not IsDBNull(rtData.Rows(i).Item("BR2")) Then
                 rtData.Rows(i).Item("ST3") = rtData.Rows(i).Item("ST3") & " pk:" & FormatNumber(rtData.Rows(i).Item("BR2"), 2)
 
                 ' Packaging becomes a package count when above 1. For example, BR1 120 and BR2 12
