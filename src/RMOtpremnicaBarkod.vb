@@ -48,8 +48,10 @@ Public Class RMOtpremnicaBarkod
         Catch ex As System.Net.WebException
             ' On any service failure the constructor returns early. The report then has no rows,
             ' and the labels keep their designer text.
+            RMSSL.Abort()
             GlobalWebServiceMessage() : Exit Sub
         Catch ex As Exception
+            RMSSL.Abort()
             GlobalServiceMessage("RMOtpremnica", ex.ToString) : Exit Sub
         End Try
 
@@ -147,7 +149,7 @@ Public Class RMOtpremnicaBarkod
             If ParRok = "42" Or ParRok = "43" Then rm_dataset.Rows(i)("BR2") = System.DBNull.Value
         Next
 
-        ' Both totals depend on the mass sum. When it is zero, the volume total is hidden too.
+        ' The volume total shows when either the mass or the volume sum is not zero.
         If masaRBCount <> 0 Then
             Dim softOpisMasaZapremina As String = ""
 
@@ -157,13 +159,16 @@ Public Class RMOtpremnicaBarkod
             softOpisMasaZapremina = softOpisMasaZapremina.PadRight(20)
             softOpisMasaZapremina = softOpisMasaZapremina & FormatNumber((masaRBCount), 5) & " / " & FormatNumber((masaBrutoRBCount), 5)
             fldSumaMase.Text = softOpisMasaZapremina
-
+        Else
+            fldSumaMase.Visible = False
+        End If
+        If masaRBCount <> 0 Or zapreminaRBCount <> 0 Then
+            Dim softOpisMasaZapremina As String = ""
             softOpisMasaZapremina = (LR(557) & " " & LR(1779).ToLower & ":")
             softOpisMasaZapremina = softOpisMasaZapremina.PadRight(20)
             softOpisMasaZapremina = softOpisMasaZapremina & FormatNumber((zapreminaRBCount), 3)
             fldSumaZapremine.Text = softOpisMasaZapremina
         Else
-            fldSumaMase.Visible = False
             fldSumaZapremine.Visible = False
         End If
 
