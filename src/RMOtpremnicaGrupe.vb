@@ -76,9 +76,11 @@ Public Class RMOtpremnicaGrupe
             dt = proxy.PrintFaktura(gFirmaGUID, FazID, ParameterString).Tables(0).Copy
             proxy.Close()
         Catch webEx As System.Net.WebException
+            proxy.Abort()
             GlobalWebServiceMessage()
             Exit Sub
         Catch ex As Exception
+            proxy.Abort()
             GlobalServiceMessage("RMOtpremnica", ex.ToString)
             Exit Sub
         End Try
@@ -189,12 +191,15 @@ Public Class RMOtpremnicaGrupe
             gg = gg.PadRight(20)
             gg = gg & FormatNumber(CDec(sumaMase), 5) & " / " & FormatNumber(CDec(sumaMaseBrutto), 5)
             fldSumaMase.Text = gg
+        Else
+            fldSumaMase.Visible = False
+        End If
+        If sumaMase <> 0 Or sumaZapremine <> 0 Then
             gg = LR(557) & " " & LR(1779).ToLower & ":"
             gg = gg.PadRight(20)
             gg = gg & FormatNumber(CDec(sumaZapremine), 3)
             fldSumaZapremine.Text = gg
         Else
-            fldSumaMase.Visible = False
             fldSumaZapremine.Visible = False
         End If
 
