@@ -36,7 +36,9 @@ Public Class RMPDV_SL2
             End If
             MyService.Close()
         Catch ex As Exception
-            ex.ToString()
+            MyService.Abort()
+            GlobalServiceMessage("RMPDV_SL2", ex.ToString)
+            Exit Sub
         End Try
 
         '================================================
