@@ -72,6 +72,7 @@ Public Class RMPOSUplateReport
                 ' recipient hiding and the store name and phone below are never applied.
                 If Not err = "" Then lblTitle.Text = err : Exit Sub
             Catch ex As Exception
+                rm.Abort()
                 lblTitle.Text = ex.Message : Exit Sub
             End Try
 
