@@ -21,6 +21,7 @@ Public Class RMPolitikeReport
             End If
             myService.Close()
         Catch ex As Exception
+            myService.Abort()
             GlobalServiceMessage("RMPolitikeReport", ex.ToString)
             ' On failure the report keeps its designer placeholder texts and shows no rows.
             Exit Sub
@@ -30,7 +31,9 @@ Public Class RMPolitikeReport
         RmIzvjestaji1.Tables.Clear()
         ' Copy is needed because a DataTable can belong to only one DataSet. The copied table must
         ' be named PolitikeDT so the designer bindings and the footer total find it.
-        RmIzvjestaji1.Tables.Add(dsResult.Tables(0).Copy)
+        Dim dtPolitike As DataTable = dsResult.Tables(0).Copy
+        dtPolitike.TableName = "PolitikeDT"
+        RmIzvjestaji1.Tables.Add(dtPolitike)
 
         txtTitle.Text = Naziv
         txtSubTitle.Text = LR(608) & FormatDateTime(OdDat, DateFormat.ShortDate) & " " & LR(609) & " " & FormatDateTime(DoDat, DateFormat.ShortDate)
