@@ -43,6 +43,7 @@ Public Class RMPrijemniListReport
         Catch checkException As Exception
             ' On a service failure the constructor returns here, so the report keeps its
             ' placeholder texts and has no rows.
+            service.Abort()
             GlobalServiceMessage("RMPrijemniListReport", checkException.ToString)
             Exit Sub
         End Try
@@ -210,9 +211,9 @@ Public Class RMPrijemniListReport
             Dim myRMS_SIFRA As String = GetCurrentColumnValue("RMS_SIFRA").ToString
             Dim myART_KATRB As String = GetCurrentColumnValue("ART_KATBR").ToString
 
-            ' Only codes of length 11 are checked. Status 0 is clear, 1 is orange, and anything
-            ' higher is red.
-            If myRMS_SIFRA.Length = 11 Then
+            ' Only codes of length 11 that have a date are checked. Status 0 is clear, 1 is orange,
+            ' and anything higher is red.
+            If myRMS_SIFRA.Length = 11 AndAlso myART_KATRB <> "" Then
                 Select Case clsFEFO3.StatusStavke(myRMS_SIFRA, myDatDok, myDatDokPrateci, CDate(myART_KATRB), 6)
                     Case 0
                         fldKataloski.BackColor = Color.Transparent
