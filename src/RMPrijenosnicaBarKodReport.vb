@@ -36,6 +36,7 @@ Public Class RMPrijenosnicaBarKodReport
             End If
             CloudRMServisClient.Close()
         Catch ex As Exception
+            CloudRMServisClient.Abort()
             GlobalServiceMessage("RMPrijenosnicaKalkReport", ex.ToString)
             ' Leaves the report with its designer placeholder texts and no loaded rows.
             Exit Sub
