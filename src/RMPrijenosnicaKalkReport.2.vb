@@ -30,6 +30,7 @@ Partial Public Class RMPrijenosnicaKalkReport
 
             SQLServ.Close()
         Catch ex As Exception
+            SQLServ.Abort()
             GlobalServiceMessage("RMPrijenosnicaKalkReport", ex.ToString)
             ' On a failed call the report keeps only its designer defaults. No data, translated
             ' labels or variant layout are applied.
@@ -114,10 +115,16 @@ Partial Public Class RMPrijenosnicaKalkReport
             Dim dv As DataView = New DataView(ds.Tables(0))
             dv.Sort = "ART_KATBR ASC"
             ' ToTable() keeps the source table's name, so the sorted copy is still found as
-            ' "Prijenosnice". Removing and adding moves it to the end of the table list, so it no
-            ' longer sits at index 0.
+            ' "Prijenosnice". Removing and adding moves it to the end of the table list. The tables
+            ' before it are then moved behind it, so it sits at index 0 again.
             ds.Tables.Remove(ds.Tables(0))
-            ds.Tables.Add(dv.ToTable())
+            Dim tblSortirana As DataTable = dv.ToTable()
+            ds.Tables.Add(tblSortirana)
+            Do While ds.Tables(0) IsNot tblSortirana
+                Dim tblPomak As DataTable = ds.Tables(0)
+                ds.Tables.Remove(tblPomak)
+                ds.Tables.Add(tblPomak)
+            Loop
         End If
         ds.Tables(0).AcceptChanges()
         ds.AcceptChanges()
