@@ -388,7 +388,7 @@ Partial Class RMPrijenosniceReport
         '
         'fldNC1
         '
-        Me.fldNC1.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Prijenosnice.SaSkladNC")})
+        Me.fldNC1.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Prijenosnice.SaSkladNC", "{0:n2}")})
         Me.fldNC1.Font = New System.Drawing.Font("Tahoma", 8.0!)
         Me.fldNC1.LocationFloat = New DevExpress.Utils.PointFloat(429.5554!, 0.0!)
         Me.fldNC1.Name = "fldNC1"
@@ -979,7 +979,7 @@ Partial Class RMPrijenosniceReport
         Me.PageHeader.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrLabel41, Me.lblSifraP, Me.lblMarza2P, Me.lblPorez2P, Me.XrLabel35, Me.XrLabel34, Me.XrLabel33, Me.XrLabel32, Me.lblMPC1P, Me.lblNC2P, Me.lblPorez1P, Me.lblNC1P, Me.lblKolicinaP, Me.lblNazivP, Me.lblKataloskiP, Me.XrLabel24, Me.lblRbrP, Me.XrLabel19, Me.lblMarza1P, Me.lblMPC2P, Me.XrLabel40})
         Me.PageHeader.HeightF = 75.00014!
         Me.PageHeader.Name = "PageHeader"
-        Me.PageHeader.PrintOn = DevExpress.XtraReports.UI.PrintOnPages.NotWithReportFooter
+        Me.PageHeader.PrintOn = DevExpress.XtraReports.UI.PrintOnPages.NotWithReportHeader
         '
         'XrLabel41
         '
