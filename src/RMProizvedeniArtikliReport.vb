@@ -22,6 +22,7 @@ Public Class RMProizvedeniArtikliReport
         Catch ex As Exception
             ' On failure the constructor returns here, so the report keeps its designer
             ' placeholder texts and no rows.
+            CloudRMServisi.Abort()
             Call GlobalServiceMessage("RMPrometArtikalaReport", ex.ToString)
             Exit Sub
         End Try
