@@ -21,6 +21,7 @@ Public Class RMPrometArtikalaReport
                 Exit Sub
             End If
         Catch e As Exception
+            myServiceClient.Abort()
             GlobalServiceMessage("RMPrometArtikalaReport", e.ToString)
             Exit Sub
         End Try
