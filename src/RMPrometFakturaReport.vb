@@ -92,9 +92,11 @@ Public Class RMPrometFakturaReport
 
 
             Catch ex As System.Net.WebException
+                .Abort()
                 GlobalWebServiceMessage()
                 Exit Sub
             Catch ex As Exception
+                .Abort()
                 GlobalServiceMessage("RMPrometFakturaReport", ex.ToString)
                 ErM = ex.ToString
                 Exit Sub
