@@ -39,6 +39,8 @@ Public Class RMPrometSmjenePoArtPumpe
         Catch ex As System.Net.WebException
 
             GlobalWebServiceMessage()
+            RMServis.Abort()
+            SetHourGlass(False)
 
             ' On a service failure the constructor returns here and the rest of the setup is
             ' skipped.
@@ -48,13 +50,15 @@ Public Class RMPrometSmjenePoArtPumpe
 
             GlobalServiceMessage("RMPrometSmjenePoArtPumpe", ex.ToString())
             ex.ToString()
+            RMServis.Abort()
+            SetHourGlass(False)
 
             Return
 
         End Try
 
         txtTitle.Text = LR(1867)
-        lblSubTitle2.Text = LR(1041) + ": " + CStr(ZaSkladiste)
+        lblSubTitle2.Text = LR(1041) + ": " + NazivSkladista
 
         lblSifra.Text = LR(181)
         lblNaziv.Text = LR(1118)
