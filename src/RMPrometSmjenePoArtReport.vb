@@ -22,6 +22,7 @@ Public Class RMPrometSmjenePoArtReport
             txtSubTitle.Text = String.Format("{0}:{1}  {2}:{3}", LR(1869, -1), OdSmjene, LR(609, -1), DoSmjene)  ' Smjene: 
             ' PrometSmjene.RMS_Smjena, PrometSmjene.RMZ_Izlaz, PrometSmjene.RMZ_POS_KASA
             DS.Tables.Add(SourceDT)
+            CloudServis.Close()
             ' 42 removes the register group band, so rows group only by AGP_NAZIV. 40 keeps the
             ' band but relabels its caption.
             If SamoSaKase = 42 Then
@@ -53,11 +54,13 @@ Public Class RMPrometSmjenePoArtReport
                 ex.ToString()
                 SetHourGlass(False)
                 Exit Sub
+            Finally
+                CloudServis.Abort()
             End Try
         End If
 
         txtTitle.Text = LR(1867, -1)   ' Prikaz prometa u smjenama
-        lblSubTitle2.Text = String.Format("{0}: {1}", LR(1041, -1), ZaSkladiste) ' Za skladište IzSKLADISTE:
+        lblSubTitle2.Text = String.Format("{0}: {1}", LR(1041, -1), NazivSkladista) ' Za skladište IzSKLADISTE:
 
         ' SifraArtikla NazivArtikla; Kolicina; Cijena; Popust; Iznos
         lblSifra.Text = LR(181, -1)     ' Šifra
