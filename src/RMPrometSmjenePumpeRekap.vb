@@ -41,16 +41,20 @@ Public Class RMPrometSmjenePumpeRekap
             End If
             RM.Close()
         Catch WebEx As System.Net.WebException
+            RM.Abort()
             GlobalWebServiceMessage()
+            SetHourGlass(False)
             Exit Sub
         Catch Ex As Exception
+            RM.Abort()
             GlobalServiceMessage("RMPrometSmjenePumpeRekap", Ex.ToString)
             Ex.ToString()
+            SetHourGlass(False)
             Exit Sub
         End Try
 
         txtTitle.Text = LR(1867, -1)
-        lblSubTitle2.Text = LR(1041, -1) & ": " & ZaSkladiste
+        lblSubTitle2.Text = LR(1041, -1) & ": " & NazivSkladista
 
         lblTarifa.Text = LR(200, -1)
         lblPorezPos.Text = LR(828, -1)
