@@ -43,16 +43,20 @@ Partial Public Class RMPrometSmjeneReport
             ' is set.
             proxy.Close()
         Catch ex As System.Net.WebException
+            proxy.Abort()
+            SetHourGlass(False)
             GlobalWebServiceMessage()
             Exit Sub
         Catch exc As Exception
+            proxy.Abort()
+            SetHourGlass(False)
             GlobalServiceMessage("RMPrometFakturaReport", exc.ToString)
             exc.ToString()
             Exit Sub
         End Try
 
         txtTitle.Text = LR(1867, -1)
-        lblSubTitle2.Text = $"{LR(1041, -1)}: {ZaSkladiste}"
+        lblSubTitle2.Text = $"{LR(1041, -1)}: {NazivSkladista}"
 
         lblNaziv.Text = LR(1438, -1)
         lblIznos.Text = LR(2032, -1)
