@@ -72,6 +72,7 @@ Public Class RMRadniNalogReport
             ' A non-empty service message ends setup here. The report keeps its designer
             ' placeholder texts and has no rows.
             If Not (String.IsNullOrEmpty(X_Message)) Then
+                client.Close()
                 WarningMessage(X_Message)
                 Exit Sub
             End If
@@ -79,6 +80,7 @@ Public Class RMRadniNalogReport
             client.Close()
 
         Catch ex As Exception
+            client.Abort()
             WarningMessage(ex.Message)
             Exit Sub
         End Try
