@@ -23,6 +23,7 @@ Public Class RMRadniNalogServisiranja
                 Exit Sub
             End If
         Catch ex As Exception
+            CloudService.Abort()
             GlobalServiceMessage("RMRadniNalogServisiranja", ex.Message)
             Exit Sub
         End Try
@@ -79,8 +80,10 @@ Public Class RMRadniNalogServisiranja
         lblOznaka.Text = LR(526, -1)
 
         lblKreirao.Text = LR(1226, -1)
-        ' Assumes the service returned at least one row; the creator is taken from the first row.
-        lblKreirao2.Text = NullToPrazno(tblRNServisa.Rows(0).Item("JUZER"))
+        ' The creator is taken from the first row, when the service returned any rows.
+        If tblRNServisa.Rows.Count > 0 Then
+            lblKreirao2.Text = NullToPrazno(tblRNServisa.Rows(0).Item("JUZER"))
+        End If
 
         ' The copy keeps the table name "RNServisa", which the report's DataMember and every field
         ' binding rely on.
