@@ -65,10 +65,12 @@ Partial Public Class RMRealizacijaReport
             End If
 
         Catch exC As CommunicationException
+            CRM.Abort()
             GlobalWebServiceMessage()
             SetHourGlass(False)
             Exit Sub
         Catch ex As Exception
+            CRM.Abort()
             GlobalServiceMessage("RMRealizacijaReport", ex.ToString)
             SetHourGlass(False)
             Exit Sub
