@@ -166,6 +166,7 @@ Public Class RMRokUpitna
                     lbnPartner.Text = String.Empty
                 End If
                 frmPartneri.Close()
+                frmPartneri.Dispose()
             End If
             cPartner.Dispose()
         Else
