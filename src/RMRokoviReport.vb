@@ -26,6 +26,7 @@ Public Class RMRokoviReport
                 Exit Sub
             End If
         Catch ex As Exception
+            RMService.Abort()
             GlobalServiceMessage("RMRokoviReport", ex.ToString)
             Exit Sub
         End Try
