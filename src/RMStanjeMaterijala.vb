@@ -29,10 +29,13 @@ Public Class RMStanjeMaterijala
                 ' Leaving here returns a report with no data and its designer placeholder texts.
                 If Not String.IsNullOrEmpty(sErrorMessage) Then
                     WarningMessage(sErrorMessage)
+                    tklSad.Dispose()
                     Exit Sub
                 End If
             Catch ex As Exception
+                .Abort()
                 GlobalServiceMessage("RMStanjeMaterijalaReport", ex.ToString())
+                tklSad.Dispose()
                 Exit Sub
             End Try
 
