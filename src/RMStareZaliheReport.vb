@@ -682,10 +682,12 @@ Public Class RMStareZaliheReport
                 sm.Dispose()
             End If
         Catch exCom As ServiceModel.CommunicationException
+            WBL.Abort()
             GlobalWebServiceMessage()
             SetHourGlass(False)
             Exit Sub
         Catch ex As Exception
+            WBL.Abort()
             GlobalServiceMessage("RMStareZaliheReport", ex.ToString)
             SetHourGlass(False)
             Exit Sub
@@ -759,8 +761,10 @@ Public Class RMStareZaliheReport
         ' Quantity decimals follow gK. For example, gK = 3 gives "{0:n3}", shown as 1,234.500.
         Me.fldKolicina.DataBindings(0).FormatString = "{0:n" & gK & "}"
         ' The copied table does not belong to ds, so it stays usable after ds is disposed below.
-        Me.DataSource = ds.Tables("UlaziIzlazi").Copy
-        Me.DataMember = "UlaziIzlazi"
+        If ds.Tables("UlaziIzlazi") IsNot Nothing Then
+            Me.DataSource = ds.Tables("UlaziIzlazi").Copy
+            Me.DataMember = "UlaziIzlazi"
+        End If
 
         SetHourGlass(False)
         ds.Dispose()
