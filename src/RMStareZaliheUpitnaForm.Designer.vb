@@ -188,7 +188,7 @@ Partial Class RMStareZaliheUpitnaForm
         'btnDole
         '
         Me.btnDole.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnDole.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnDole.DialogResult = System.Windows.Forms.DialogResult.None
         Me.btnDole.ImageOptions.Image = CType(resources.GetObject("btnDole.ImageOptions.Image"), System.Drawing.Image)
         Me.btnDole.ImageOptions.Location = CType(2, DevExpress.XtraEditors.ImageLocation)
         Me.btnDole.Location = New System.Drawing.Point(187, 92)
@@ -199,7 +199,7 @@ Partial Class RMStareZaliheUpitnaForm
         'btnGore
         '
         Me.btnGore.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnGore.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnGore.DialogResult = System.Windows.Forms.DialogResult.None
         Me.btnGore.ImageOptions.Image = CType(resources.GetObject("btnGore.ImageOptions.Image"), System.Drawing.Image)
         Me.btnGore.ImageOptions.Location = CType(2, DevExpress.XtraEditors.ImageLocation)
         Me.btnGore.Location = New System.Drawing.Point(187, 49)
