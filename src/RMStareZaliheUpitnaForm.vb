@@ -24,7 +24,7 @@ Public Class RMStareZaliheUpitnaForm
         Call PopulateCheckList()
 
         ' Defaults the start date to the first day of the current month.
-        deOdDatuma.EditValue = FMDT(CDate(String.Format("1-{0}-{1}", Month(Now), Year(Now))), DateFormat.ShortDate)
+        deOdDatuma.EditValue = FMDT(New Date(Year(Now), Month(Now), 1), DateFormat.ShortDate)
 
         ' Default minimum age is 90 days.
         ceBrojDana.EditValue = 90
@@ -480,6 +480,8 @@ Public Class RMStareZaliheUpitnaForm
         ' The report opens in a ribbon preview and is not sent straight to a printer.
         x = New DevExpress.XtraReports.UI.ReportPrintTool(report, False)
         x.ShowRibbonPreview()
+
+        Call SetHourGlass(False)
 
     End Sub
 End Class
