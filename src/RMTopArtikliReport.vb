@@ -26,6 +26,7 @@ Public Class RMTopArtikliReport
                 Exit Sub
             End If
         Catch ex As Exception
+            CloudClient.Abort()
             GlobalServiceMessage("RMTopArtikliReport", ex.ToString)
             Exit Sub
         End Try
