@@ -182,6 +182,7 @@ Public Class RMTrgKnjigeUpitnaForm
 
             Dim brojSEL = selektGrupa.SelectedCount
             If brojSEL = 0 Then
+                Call SetHourGlass(False)
                 WarningMessage(LR(175, -1) & " - " & gViewGrupe.ViewCaption)
                 GCGrupe.Focus()
                 GCGrupe.Select()
@@ -232,6 +233,7 @@ Public Class RMTrgKnjigeUpitnaForm
 
         Dim pt As PrintTool = New ReportPrintTool(frm, False)
         pt.ShowRibbonPreview()
+        Call SetHourGlass(False)
 
     End Sub
 
