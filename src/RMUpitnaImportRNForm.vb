@@ -11,6 +11,8 @@ Public Class RMUpitnaImportRNForm
 
     Friend PomocniCallBack As SetPartnerDelegat = Nothing
     Private oldKupac As String = ""
+    Private alvatecDatoteka As String = ""
+    Private alvatecDatum As Object = Nothing
 
     Private Sub RMUpitnaImportRNForm_Load(sender As Object, e As EventArgs) Handles Me.Load
         isLoading = True
@@ -136,7 +138,13 @@ Public Class RMUpitnaImportRNForm
                 WarningMessage("Odaberite datoteku za pripremu alvatec importa!")
                 Exit Sub
             End If
-            sourceDS.ReadXml(txtDatoteka.Text)
+            sourceDS.Reset()
+            Try
+                sourceDS.ReadXml(txtDatoteka.Text)
+            Catch ex As Exception
+                WarningMessage("Neispravna datoteka za pripremu!")
+                Exit Sub
+            End Try
             If sourceDS IsNot Nothing Then
                 If sourceDS.Tables.Count = 0 Then
                     WarningMessage("Neispravna datoteka za pripremu!")
@@ -150,6 +158,7 @@ Public Class RMUpitnaImportRNForm
             lblPoruka.Visible = True
             ProgreSS.Visible = True
             SetHourGlass(True)
+            btnSnimi.Enabled = False
             ' Refresh and DoEvents let the label and bar paint before the work starts.
             Me.Refresh()
             Application.DoEvents()
@@ -317,13 +326,15 @@ Public Class RMUpitnaImportRNForm
     Private Sub AlvatecPripremaImportaPoziv()
         ' BeginInvoke runs the preparation on a pool thread. AlvatecKraj is called when it
         ' finishes.
+        alvatecDatoteka = txtDatoteka.Text
+        alvatecDatum = deDatum.EditValue
         Dim thread As New PokreniAlvatecImportDelegat(AddressOf AlvatecPripremaImporta)
         thread.BeginInvoke(New AsyncCallback(AddressOf AlvatecKraj), thread)
     End Sub
 
     Private Sub AlvatecPripremaImporta()
         Dim i As Integer
-        Dim sDir As String = IO.Path.GetDirectoryName(txtDatoteka.Text)
+        Dim sDir As String = IO.Path.GetDirectoryName(alvatecDatoteka)
         Dim dv As New DataView(sourceDS.Tables(0))
         dv.Sort = "vrsta_naloga,datum_dokumenta,konto"
 
@@ -382,7 +393,7 @@ Public Class RMUpitnaImportRNForm
                         myRow("GKM_PARTNER") = modMain.GetFirma().GenerickiPartnerMaloprodaje
                         myRow("GKM_VN") = myVN
                         myRow("GKM_NALOG") = myGKNalog
-                        myRow("GKM_DATNALOG") = deDatum.EditValue
+                        myRow("GKM_DATNALOG") = alvatecDatum
                         myRow("GKM_DOK") = dv.Item(i).Item("dokument")
                         myRow("GKM_DATDOK") = dv.Item(i).Item("datum_dokumenta")
 
@@ -426,7 +437,7 @@ Public Class RMUpitnaImportRNForm
                         myRow("GKM_PARTNER") = modMain.GetFirma().GenerickiPartnerMaloprodaje
                         myRow("GKM_VN") = myVN
                         myRow("GKM_NALOG") = myGKNalog
-                        myRow("GKM_DATNALOG") = deDatum.EditValue
+                        myRow("GKM_DATNALOG") = alvatecDatum
                         myRow("GKM_DOK") = dv.Item(i).Item("dokument")
                         myRow("GKM_DATDOK") = dv.Item(i).Item("datum_dokumenta")
                         myRow("GKM_DUGUJE") = 0
@@ -468,7 +479,7 @@ Public Class RMUpitnaImportRNForm
                     myRow("GKM_PARTNER") = ""
                     myRow("GKM_VN") = myVN
                     myRow("GKM_NALOG") = myGKNalog
-                    myRow("GKM_DATNALOG") = deDatum.EditValue
+                    myRow("GKM_DATNALOG") = alvatecDatum
                     myRow("GKM_DOK") = dv.Item(i).Item("dokument")
                     myRow("GKM_DATDOK") = dv.Item(i).Item("datum_dokumenta")
                     UlozniPDVIznos = dv.Item(i).Item("duguje")
@@ -585,6 +596,14 @@ Public Class RMUpitnaImportRNForm
             Invoke(d, args)
             Return
         End If
+        Try
+            CType(rezultat.AsyncState, PokreniAlvatecImportDelegat).EndInvoke(rezultat)
+        Catch ex As Exception
+            SetHourGlass(False)
+            btnSnimi.Enabled = True
+            WarningMessage(ex.Message)
+            Return
+        End Try
         MsgBox("Priprema gotova.")
         Close()
     End Sub
