@@ -136,6 +136,7 @@ Public Class RMUpitnaNaloziForm
         ' The flag must be cleared on this early exit too, or every later year or row change would
         ' be ignored.
         If GView.RowCount = 0 Then
+            GCCNalozi.DataSource = Nothing
             isLoading = False
             Exit Sub
         End If
