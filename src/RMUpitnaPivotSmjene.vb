@@ -179,7 +179,7 @@ Public Class RMUpitnaPivotSmjene
             ' Each non-empty partner or recipient code builds its own classPartneri, one per row
             ' and column, with no caching.
             For i = 0 To ds.Tables(0).Rows.Count - 1
-                If ds.Tables(0).Rows(i).Item("RMZ_PARTNER") <> "" Then
+                If ds.Tables(0).Rows(i).Item("RMZ_PARTNER").ToString <> "" Then
                     p = New classPartneri(ds.Tables(0).Rows(i).Item("RMZ_PARTNER"))
                     If p IsNot Nothing Then
                         ds.Tables(0).Rows(i).Item("Partner_Naziv") = p.Naziv
@@ -192,7 +192,7 @@ Public Class RMUpitnaPivotSmjene
                     ds.Tables(0).Rows(i).Item("Partner_Naziv") = ""
                 End If
 
-                If ds.Tables(0).Rows(i).Item("RMZ_PRIMALAC") <> "" Then
+                If ds.Tables(0).Rows(i).Item("RMZ_PRIMALAC").ToString <> "" Then
                     p = New classPartneri(ds.Tables(0).Rows(i).Item("RMZ_PRIMALAC"))
                     If p IsNot Nothing Then
                         ds.Tables(0).Rows(i).Item("Primalac_Naziv") = p.Naziv
@@ -210,6 +210,7 @@ Public Class RMUpitnaPivotSmjene
             ds.AcceptChanges()
 
         Catch ex As Exception
+            CS.Abort()
             WarningMessage(ex.Message)
         End Try
 
@@ -398,6 +399,8 @@ Public Class RMUpitnaPivotSmjene
                 myStaId = CS.Statistika_Snimi(gFirmaGUID, myStaId, myNazivIzvjestaja, rgVrsta.EditValue, 20, data)
                 CS.Close()
                 OKMessage("Snimljeno!")
+                PopulateLookupIzvjestaja()
+                LookUpIzvjestaji.EditValue = myStaId
             Catch ex As Exception
                 GlobalServiceMessage("RMUpitnaPivotSmjena-Snimi", ex.ToString)
             End Try
@@ -487,6 +490,7 @@ Public Class RMUpitnaPivotSmjene
             CS.Statistika_BrisiDefiniciju(gFirmaGUID, myId)
             CS.Close()
             OKMessage("Obrisano!")
+            PopulateLookupIzvjestaja()
         Catch ex As Exception
             GlobalServiceMessage("RMUpitnaPivotSmjena-BrišiDefiniciju", ex.ToString)
         End Try
@@ -517,6 +521,7 @@ Public Class RMUpitnaPivotSmjene
 
             Dim ci As New DevExpress.XtraEditors.Controls.LookUpColumnInfo("STA_NAZIV", LR(336, -1), 180)
 
+            LookUpIzvjestaji.Properties.Columns.Clear()
             LookUpIzvjestaji.Properties.Columns.Add(ci)
             LookUpIzvjestaji.EditValue = 0
         Catch ex As Exception
