@@ -374,8 +374,13 @@ Public Class RMZbirneFaktureUpitnaForm
 
         myBrojSklDes.Clear()
         ' A group list is built only when fewer than all groups are checked. When all groups are
-        ' checked, myNizGrupa stays empty. When none are checked, the loop finds nothing and it
-        ' also stays empty, so posting gets the same empty string in both cases.
+        ' checked, myNizGrupa stays empty. When groups exist and none are checked, posting is refused.
+        If selektGrupa.SelectedCount = 0 AndAlso CType(GCGrupe.DataSource, DataTable).Rows.Count > 0 Then
+            WarningMessage(LR(175, -1) + " - " + gViewGrupe.ViewCaption)
+            GCGrupe.Focus()
+            GCGrupe.Select()
+            Exit Sub
+        End If
         If CType(GCGrupe.DataSource, DataTable).Rows.Count > selektGrupa.SelectedCount Then
             Dim selected As Boolean
             ' Only the rows the view currently shows are walked. The auto-filter row therefore
@@ -478,7 +483,7 @@ Public Class RMZbirneFaktureUpitnaForm
             Exit Sub
         End If
 
-        ' Printing needs at least one checked group. Posting does not check this.
+        ' Printing needs at least one checked group, as posting does.
         ii = selektGrupa.SelectedCount
         If ii = 0 Then
             WarningMessage(LR(175, -1) + " - " + gViewGrupe.ViewCaption)
@@ -752,6 +757,7 @@ Public Class RMZbirneFaktureUpitnaForm
                 e.Cancel = True
             End If
             myPartneriForm.Close()
+            myPartneriForm.Dispose()
         End If
         cPartner.Dispose()
     End Sub
@@ -790,6 +796,7 @@ Public Class RMZbirneFaktureUpitnaForm
                     e.Cancel = True
                 End If
                 mForm.Close()
+                mForm.Dispose()
             End If
         Else
             lbnObrJed.Text = ""
