@@ -239,8 +239,8 @@ Public Class RadniNalogArtikalForm
         If be.EditValue <> String.Empty Then
             ' Article prices must be loaded before the recalculation, which works from the cost
             ' price editor.
-            PostaviStvariZaArtikal(be.EditValue, isNew)
             If Not myOldSifra = be.EditValue Then
+                PostaviStvariZaArtikal(be.EditValue, isNew)
                 PreracunStavki(ceCijenaKostanja)
             End If
 
