@@ -12,9 +12,11 @@ Partial Public Class RadniNalogForm
         If GVZag.FocusedRowHandle = Int32.MinValue Or GVZag.FocusedRowHandle = -2147483646 Then Exit Sub
         ' A group row has no cell values of its own, so both ids are read from a data row inside
         ' the group at myFazRowIndex.
+        Dim myRowHandle As Integer = GVZag.FocusedRowHandle
         If GVZag.IsGroupRow(myFazRowIndex) Then
-            otacZagId = GVZag.GetRowCellValue(GVZag.GetDataRowHandleByGroupRowHandle(myFazRowIndex), colRMZ_OTAC_ID)
-            zagId = GVZag.GetRowCellValue(GVZag.GetDataRowHandleByGroupRowHandle(myFazRowIndex), colRMZ_ID)
+            myRowHandle = GVZag.GetDataRowHandleByGroupRowHandle(myFazRowIndex)
+            otacZagId = GVZag.GetRowCellValue(myRowHandle, colRMZ_OTAC_ID)
+            zagId = GVZag.GetRowCellValue(myRowHandle, colRMZ_ID)
         Else
             otacZagId = GVZag.GetFocusedRowCellValue(colRMZ_OTAC_ID)
             zagId = GVZag.GetFocusedRowCellValue(colRMZ_ID)
@@ -114,17 +116,17 @@ Partial Public Class RadniNalogForm
         Dim myPartner As String = ""
 
         ' The partner label is set only when the partner code is present, as "code - name".
-        If Not String.IsNullOrEmpty(GVZag.GetFocusedRowCellValue(colRMZ_PARTNER)) Then
-            myPartner = GVZag.GetFocusedRowCellValue(colRMZ_PARTNER) & " - " & GVZag.GetFocusedRowCellValue(colPARTNERNAZIV)
+        If Not String.IsNullOrEmpty(Convert.ToString(GVZag.GetRowCellValue(myRowHandle, colRMZ_PARTNER))) Then
+            myPartner = GVZag.GetRowCellValue(myRowHandle, colRMZ_PARTNER) & " - " & GVZag.GetRowCellValue(myRowHandle, colPARTNERNAZIV)
         End If
 
         Dim rep As New LineWin.RMRadniNalogReport(zagId, otacZagId,
-                                                  GVZag.GetFocusedRowCellValue(colRMZ_DOK),
-                                                  GVZag.GetFocusedRowCellValue(colRMZ_DATDOK),
-                                                  GVZag.GetFocusedRowCellValue(colRMZ_SKLADISTE),
-                                                  GVZag.GetFocusedRowCellValue(colRMZ_SKLADISTE2),
+                                                  GVZag.GetRowCellValue(myRowHandle, colRMZ_DOK),
+                                                  GVZag.GetRowCellValue(myRowHandle, colRMZ_DATDOK),
+                                                  GVZag.GetRowCellValue(myRowHandle, colRMZ_SKLADISTE),
+                                                  GVZag.GetRowCellValue(myRowHandle, colRMZ_SKLADISTE2),
                                                   0,
-                                                  GVZag.GetFocusedRowCellValue(colRMZ_DOKPRATECI),
+                                                  GVZag.GetRowCellValue(myRowHandle, colRMZ_DOKPRATECI),
                                                   myPartner, isKalkulacija, mySort, isBezProfit)
 
         Dim printTool As New DevExpress.XtraReports.UI.ReportPrintTool(rep)
