@@ -160,10 +160,11 @@ Partial Public Class RadniNalogForm
 
             Dim mySta = New classRMSta(Me, "StanjaPoSkladistima", Me.Name)
 
-            ' The lambda body runs on the new thread, so _Konto, staId and the focused row's date
-            ' are read when that thread starts, not when it is created.
+            ' The lambda body runs on the new thread, so _Konto and staId are read when that thread
+            ' starts; the focused row's date is read here, before the thread is created.
+            Dim zaDatum = CDate(GVZag.GetFocusedRowCellValue(colRMZ_DATDOK))
             stanjeArtiklaThread = New Thread(Sub() mySta.StanjeArtiklaPoSkladistimaAsync(
-                                             _Konto, ZaSifru, CDate(GVZag.GetFocusedRowCellValue(colRMZ_DATDOK)), staId))
+                                             _Konto, ZaSifru, zaDatum, staId))
             stanjeArtiklaThread.IsBackground = True
             stanjeArtiklaThread.Name = "StanjeArtikla"
             stanjeArtiklaThread.Start()
@@ -349,6 +350,7 @@ Partial Public Class RadniNalogForm
                 End If
             Catch ex As Exception
                 ' Service exceptions are only logged, not shown to the user.
+                myCloudProxy.Abort()
                 GlobalServiceMessage("RadniNaloziForm-DaLiPostojePodNalozi", ex.ToString)
             End Try
         End If
