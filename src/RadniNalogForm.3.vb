@@ -407,8 +407,6 @@ Partial Public Class RadniNalogForm
 
                 Else
                     If GetUser.UserRights(gFirmaGUID).RadniNalozi = PravaPristupa.Izmjena Then
-                        btnIzmjeniZaglavlje.Enabled = False
-                        btnIzmjeniStavku.Enabled = False
                         cm_updateNC_jedna.Enabled = False
                         cm_updateNC_sve.Enabled = False
                     End If
