@@ -246,7 +246,7 @@ Partial Public Class RadniNalogForm
     Private Sub IzmjeniStavku(ByVal pritisnutoJeDugme As Boolean)
 
         If pritisnutoJeDugme Then
-            If btnNovaStavka.Enabled = False Then Exit Sub
+            If btnIzmjeniStavku.Enabled = False Then Exit Sub
         End If
 
         ' Same rule as for headers: only levels 3 and 5 may edit a line.
