@@ -525,6 +525,7 @@ Partial Public Class RadniNalogServisaForm
                     lbnServiser.Text = ""
                 End If
                 VF1.Close()
+                VF1.Dispose()
             End If
             cPartner.Dispose()
 
@@ -560,6 +561,7 @@ Partial Public Class RadniNalogServisaForm
                     lbnNarucilac.Text = ""
                 End If
                 VF1.Close()
+                VF1.Dispose()
             End If
             cPartner.Dispose()
 
