@@ -71,7 +71,7 @@ Partial Public Class RadniNalogServisaForm
             Dim rowNumber As Integer = -1
             Dim myColumn As GridColumn = myView.Columns("NOS_SIFRA")
             Try
-                rowNumber = myView.LocateByValue(rowNumber, myColumn, mySender.EditValue)
+                rowNumber = myView.LocateByValue(rowNumber, myColumn, myArtikalStruktura.Sifra)
                 ' LocateByValue returns Integer.MinValue when no row matches. It is turned into -1
                 ' so the single check below covers both the not-found case and the exception case.
                 If rowNumber = Integer.MinValue Then
@@ -219,7 +219,11 @@ Partial Public Class RadniNalogServisaForm
     ''' </summary>
     Private Sub Print_PRT(ByVal VD As Int32)
         If btnPrint.Enabled AndAlso Not ((GVZag.FocusedRowHandle = -2147483648) Or (GVZag.FocusedRowHandle = -2147483646)) Then
-            zagid = GVZag.GetFocusedRowCellValue(colRMZ_ID)
+            If GVZag.IsGroupRow(GVZag.FocusedRowHandle) Then
+                zagid = GVZag.GetRowCellValue(GVZag.GetDataRowHandleByGroupRowHandle(GVZag.FocusedRowHandle), colRMZ_ID)
+            Else
+                zagid = GVZag.GetFocusedRowCellValue(colRMZ_ID)
+            End If
             Dim myPRT As ROL_ZahjevZaOvjeru = New ROL_ZahjevZaOvjeru(zagid, VD)
             Dim tool = New ReportPrintTool(myPRT, False)
             tool.ShowRibbonPreview()
@@ -446,6 +450,7 @@ Partial Public Class RadniNalogServisaForm
                 lbnObrJed.Text = ""
             End If
             myForm.Close()
+            myForm.Dispose()
         End If
     End Sub
 
