@@ -37,6 +37,7 @@ Public Class RadninaloziOdDokumenata
             GControl.DataSource = myDS.Tables.Item(0)
         Catch ex As Exception
             ' On failure the grid stays empty, but the dialog stays open.
+            engine.Abort()
             WarningMessage(ex.Message)
         End Try
     End Sub
@@ -101,6 +102,7 @@ Public Class RadninaloziOdDokumenata
                 Exit Sub
             End If
         Catch ex As Exception
+            engine.Abort()
             WarningMessage(ex.Message)
             Exit Sub
         End Try
