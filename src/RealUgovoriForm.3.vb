@@ -461,7 +461,7 @@ Partial Public Class RealUgovoriForm
       mydt.AcceptChanges()
 
       ' Requires unique IDs. A duplicate ID makes setting the key throw.
-      mydt.PrimaryKey = New DataColumn() {mydt.Columns("ID")}
+      If mydt.Columns.Contains("ID") Then mydt.PrimaryKey = New DataColumn() {mydt.Columns("ID")}
 
     End If
 
