@@ -99,6 +99,8 @@ Partial Public Class RealUgovoriForm
         ClearFields()
         Me.GCPoslovni.DataSource = Nothing
         Me.GCOstale.DataSource = Nothing
+        Me.GCPrihodi.DataSource = Nothing
+        Me.GCGodisnji.DataSource = Nothing
 
         ' ClearFields sets MyDDC to 0, so -1 must be set after it. MyID = -1 with isNew marks a
         ' record not yet saved.
