@@ -420,12 +420,12 @@ Partial Public Class RealUgovoriForm
         End Try
         '
         If retStr = "" Then
-            ' myRowIndex is the same field Snimi uses as the contract grid row.
-            myRowIndex = GWPoslovni.FocusedRowHandle
-            GWPoslovni.DeleteRow(myRowIndex)
+            ' The premises grid row is held in a local index.
+            Dim nRowIndex As Integer = GWPoslovni.FocusedRowHandle
+            GWPoslovni.DeleteRow(nRowIndex)
             ' After a delete, focus moves to the previous row. Removing row 0 leaves the selection
             ' unchanged.
-            If myRowIndex > 0 And GWPoslovni.RowCount > 0 Then GWPoslovni.SelectRow(myRowIndex - 1)
+            If nRowIndex > 0 And GWPoslovni.RowCount > 0 Then GWPoslovni.SelectRow(nRowIndex - 1)
         End If
     End Sub
     Private Sub GWPoslovni_KeyDown(sender As Object, e As KeyEventArgs) Handles GWPoslovni.KeyDown
