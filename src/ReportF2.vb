@@ -30,6 +30,7 @@ Public Class ReportF2
                         Exit Sub
                     End If
                 Catch ex As Exception
+                    proxy.Abort()
                     modPomocneFunkcije.GlobalServiceMessage("ReportF2", ex.ToString)
                     Exit Sub
                 End Try
@@ -47,6 +48,7 @@ Public Class ReportF2
                         Exit Sub
                     End If
                 Catch ex As Exception
+                    proxy.Abort()
                     modPomocneFunkcije.GlobalServiceMessage("ReportF2", ex.ToString)
                     Exit Sub
                 End Try
