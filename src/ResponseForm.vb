@@ -368,6 +368,8 @@ Public Class ResponseForm
             myStep = 1
         Catch ex As Exception
             GlobalServiceMessage("ResponseForm-DostupnostPoDokumentu", ex.ToString)
+        Finally
+            If myServis.State <> CommunicationState.Closed Then myServis.Abort()
         End Try
 
     End Sub
@@ -406,6 +408,8 @@ Public Class ResponseForm
             myStep = 1
         Catch ex As Exception
             GlobalServiceMessage("ResponseForm-DostupnostMaterijala", ex.ToString)
+        Finally
+            If myServis.State <> CommunicationState.Closed Then myServis.Abort()
         End Try
 
     End Sub
