@@ -22,6 +22,7 @@ Public Class ReversiDOARpt
                 DS_Revers = .PrintRevers(gFirmaGUID, REZ_ID)
                 .Close()
             Catch ex As Exception
+                .Abort()
                 ERR_MSG = ex.Message
                 Call GlobalServiceMessage("ReversiDOARpt", ex.ToString)
             End Try
@@ -41,7 +42,7 @@ Public Class ReversiDOARpt
                     htmlPartner = htmlPartner & sklRacunRow.Item("SKH_TEL") & "</br>"
                     htmlPartner = htmlPartner & sklRacunRow.Item("SKH_EMAIL") & "</br>"
                     ' The fax line is added only when the warehouse has a fax number.
-                    If Not String.IsNullOrEmpty(sklRacunRow.Item("SKH_FAX")) Then htmlPartner = htmlPartner & " Fax: " & sklRacunRow.Item("SKH_FAX") & "</br>"
+                    If Not String.IsNullOrEmpty(NullToPrazno(sklRacunRow.Item("SKH_FAX"))) Then htmlPartner = htmlPartner & " Fax: " & sklRacunRow.Item("SKH_FAX") & "</br>"
                     htmlPartner = htmlPartner & "</font>"
                 End If
 
@@ -56,9 +57,9 @@ Public Class ReversiDOARpt
                         htmlPartner = "<font face='Tahoma' size='2'>"
                         htmlPartner = htmlPartner & sklRow.Item("P_NAZIV") & "</BR>"
                         htmlPartner = htmlPartner & sklRow.Item("P_ULICA") & ", " & sklRow.Item("P_ZIP") & " " & sklRow.Item("G_GRADIME") & "</BR>"
-                        If Not String.IsNullOrEmpty(sklRow.Item("P_TEL")) Then htmlPartner = htmlPartner & "Tel: " & sklRow.Item("P_TEL") & "</br>"
+                        If Not String.IsNullOrEmpty(NullToPrazno(sklRow.Item("P_TEL"))) Then htmlPartner = htmlPartner & "Tel: " & sklRow.Item("P_TEL") & "</br>"
                         htmlPartner = htmlPartner & sklRow.Item("P_EMAIL") & "</br>"
-                        If Not String.IsNullOrEmpty(sklRow.Item("P_FAX")) Then htmlPartner = htmlPartner & " Fax: " & sklRow.Item("P_FAX") & "</br>"
+                        If Not String.IsNullOrEmpty(NullToPrazno(sklRow.Item("P_FAX"))) Then htmlPartner = htmlPartner & " Fax: " & sklRow.Item("P_FAX") & "</br>"
                         htmlPartner = htmlPartner & "</font>"
                     End If
                 End If
