@@ -347,6 +347,14 @@ Partial Public Class ReversiForm
     ''' Merge adds the returned year rows after the journal row that is already in the table.
     ''' </summary>
     Friend Sub DisplayDataGodine(myDT As DataTable)
+        ' A form whose window is gone (closed before the years came) takes them here, as before.
+        If cboGodina.InvokeRequired AndAlso cboGodina.IsHandleCreated Then
+            Try
+                cboGodina.BeginInvoke(New Action(Of DataTable)(AddressOf DisplayDataGodine), myDT)
+                Exit Sub
+            Catch ex As InvalidOperationException
+            End Try
+        End If
         xDTGodine.Merge(myDT)
     End Sub
 
@@ -408,6 +416,8 @@ Partial Public Class ReversiForm
                 btnIzmjeniZaglavlje.Enabled = False
                 btnIzmjeniStavku.Enabled = False
             ElseIf GetUser.UserRights(gFirmaGUID).Predracuni = PravaKorisnika.Pravo_registracije_bez_mogucnosti_ispravke Then ' ako ce biti
+                btnIzmjeniZaglavlje.Enabled = False
+                btnIzmjeniStavku.Enabled = False
             ElseIf GetUser.UserRights(gFirmaGUID).Predracuni = PravaKorisnika.Pravo_datum_dokumenta_PP_PR_otpremnica_RN Then ' ako ce biti
                 btnIzmjeniZaglavlje.Enabled = False
                 btnIzmjeniStavku.Enabled = False
