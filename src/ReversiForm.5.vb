@@ -122,6 +122,7 @@ Partial Public Class ReversiForm
             ' is reloaded from it. The organizational unit below then comes from the chosen
             ' partner, not the typed text.
             If frm.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
+                cPartner.Dispose()
                 cPartner = New classPartneri(txtKupac.Text)
             Else
                 ctl.Text = ""
@@ -189,8 +190,12 @@ Partial Public Class ReversiForm
             Dim pt As New DevExpress.XtraReports.UI.ReportPrintTool(rpt, False)
             If bDirekt Then
                 pt.Print()
+                rpt.Dispose()
             Else
                 pt.ShowRibbonPreview()
+                AddHandler pt.PreviewRibbonForm.FormClosed, Sub(s As Object, a As System.Windows.Forms.FormClosedEventArgs)
+                                                                rpt.Dispose()
+                                                            End Sub
             End If
 
         End If
