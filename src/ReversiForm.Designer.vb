@@ -430,7 +430,7 @@ Partial Class ReversiForm
         Me.GVZag.FocusRectStyle = DevExpress.XtraGrid.Views.Grid.DrawFocusRectStyle.RowFocus
         Me.GVZag.GridControl = Me.GCZag
         Me.GVZag.GroupCount = 1
-        Me.GVZag.GroupSummary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Count, "RMZ_SKLADISTE", Nothing, "", 0)})
+        Me.GVZag.GroupSummary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Count, "REZ_SKLADISTE", Nothing, "", 0)})
         Me.GVZag.IndicatorWidth = 35
         Me.GVZag.Name = "GVZag"
         Me.GVZag.OptionsBehavior.AutoExpandAllGroups = True
@@ -912,7 +912,7 @@ Partial Class ReversiForm
         Me.colRES_KOLICINA.OptionsColumn.AllowEdit = False
         Me.colRES_KOLICINA.OptionsColumn.AllowFocus = False
         Me.colRES_KOLICINA.OptionsFilter.AutoFilterCondition = DevExpress.XtraGrid.Columns.AutoFilterCondition.BeginsWith
-        Me.colRES_KOLICINA.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "RMS_IZLAZ", "{0:n2}")})
+        Me.colRES_KOLICINA.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "RES_KOLICINA", "{0:n2}")})
         Me.colRES_KOLICINA.Visible = True
         Me.colRES_KOLICINA.VisibleIndex = 2
         Me.colRES_KOLICINA.Width = 87
