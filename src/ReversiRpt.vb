@@ -15,6 +15,7 @@ Public Class ReversiRpt
             BL_S.Close()
         Catch ex As Exception
             eror = ex.Message
+            BL_S.Abort()
             GlobalServiceMessage("ReversiRpt", ex.ToString())
         End Try
 
@@ -63,7 +64,7 @@ Public Class ReversiRpt
                     napomenaVezaDokument = "<font face='Tahoma' size='2'>"
                     napomenaVezaDokument &= RowSkl("P_NAZIV") & "</BR>"
                     napomenaVezaDokument &= RowSkl("P_ULICA") & ", " & RowSkl("P_ZIP") & " " & RowSkl("G_GRADIME") & "</BR>"
-                    If Not String.IsNullOrEmpty(RowSkl("P_TEL")) Then
+                    If Not String.IsNullOrEmpty(NullToPrazno(RowSkl("P_TEL"))) Then
                         napomenaVezaDokument &= RowSkl("P_TEL") & "</br>"
                     End If
                     napomenaVezaDokument &= RowSkl("P_EMAIL")
