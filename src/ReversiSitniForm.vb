@@ -237,7 +237,7 @@ Public Class ReversiSitniForm
 
         If cbRevers.Checked Then
             r.Item("SS_REV_PARTNER") = txtZaposleni.Text
-            r.Item("SS_REV_DATUM") = deRevDatum.EditValue
+            r.Item("SS_REV_DATUM") = If(deRevDatum.EditValue, DBNull.Value)
             r.Item("SS_REV_NAPOMENA") = txtNapomena.Text
         Else
             ' An item that is not lent keeps no borrower, date or note.
