@@ -113,7 +113,7 @@ Public Class SSDnevniForm
     Private Sub SSDnevniForm_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' -- CTRL + P
         If e.Control AndAlso e.KeyCode = Keys.P Then
-            Printaj(6)
+            Printaj(1)
         End If
     End Sub
     '
@@ -309,6 +309,14 @@ Public Class SSDnevniForm
     End Sub
 
     Private Sub DisplayDataGodine(ByVal myDT As DataTable)
+        ' A form whose window is gone (closed before the years came) takes them here, as before.
+        If Me.InvokeRequired AndAlso Me.IsHandleCreated Then
+            Try
+                Me.BeginInvoke(New PravilaIzvodaDelegat(AddressOf DisplayDataGodine), myDT)
+                Return
+            Catch ex As InvalidOperationException
+            End Try
+        End If
         xDTGodine.Merge(myDT)
     End Sub
 
@@ -551,6 +559,7 @@ Public Class SSDnevniForm
 
                 MyF.myCallBack = New PravilaIzvodaDelegat(AddressOf PostoCallBack)
                 MyF.ShowDialog()
+                MyF.Dispose()
 
             Case "7"
                 Import_Excel_Novi()
@@ -696,6 +705,12 @@ Public Class SSDnevniForm
                     SetHourGlass(False)
                     GlobalServiceMessage("SSMaster_ImportExcel_Novi", ex2.ToString)
                     Exit Sub
+                Finally
+                    Try
+                        ExcelProxy.Close()
+                    Catch
+                        ExcelProxy.Abort()
+                    End Try
                 End Try
 
                 ' The tree is reloaded before the grid because PopulateGrid reads the focused tree
@@ -706,6 +721,8 @@ Public Class SSDnevniForm
                 SetHourGlass(False)
                 WarningMessage(ex.Message)
                 Exit Sub
+            Finally
+                SetHourGlass(False)
             End Try
 
         End If
@@ -894,6 +911,8 @@ Public Class SSDnevniForm
                 Else
                     myR.Print()
                 End If
+
+                SetHourGlass(False)
         End Select
     End Sub
 
@@ -1280,6 +1299,8 @@ Public Class SSDnevniForm
             myF.DocID = DocID
             myF.SetDocCallback = New SetPartnerDelegat(AddressOf UploadIztempCallback)
             myF.ShowDialog()
+            myF.Dispose()
+            SetHourGlass(False)
 
         End If
 
