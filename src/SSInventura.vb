@@ -458,6 +458,7 @@ Public Class SSInventura
             ' A non-empty myMsg reports that the items could not be created.
             If Not myMsg = "" Then
                 WarningMessage(myMsg)
+                Ws.Close()
                 Exit Sub
             End If
 
@@ -591,6 +592,7 @@ Public Class SSInventura
                     ' A non-empty myMsg is the service's refusal, and the grid is not reloaded.
                     If Not myMsg = "" Then
                         WarningMessage(myMsg)
+                        Ws.Close()
                         Exit Sub
                     End If
 
@@ -625,6 +627,7 @@ Public Class SSInventura
                     ' As in DeleteZag, a non-empty myMsg stops the reload.
                     If Not myMsg = "" Then
                         WarningMessage(myMsg)
+                        Ws.Close()
                         Exit Sub
                     End If
 
@@ -732,6 +735,7 @@ Public Class SSInventura
                 MyDT = Ws.SS_INV_XLSExport(gFirmaGUID, GVZag.GetFocusedRowCellValue(Me.colIZ_ID), "", MyResult).Tables(0)
                 If Not MyResult = "" Then
                     WarningMessage(MyResult)
+                    Ws.Close()
                     Exit Sub
                 End If
                 Ws.Close()
@@ -809,6 +813,7 @@ Public Class SSInventura
             MyResult = Ws.SS_INV_XLSImport(gFirmaGUID, GVZag.GetFocusedRowCellValue(Me.colIZ_ID), ds, _Nacin)
             If Not MyResult = "" Then
                 WarningMessage(MyResult)
+                Ws.Close()
                 Exit Sub
             End If
             Ws.Close()
