@@ -34,6 +34,7 @@ Public Class SSInventuraIzPomDok
             sTable = ws.PopulateGRIDSSInventuraIzPomDok(gFirmaGUID).Tables(0)
             ws.Close()
         Catch ex As System.Exception
+            ws.Abort()
             GlobalServiceMessage("SSInventura-PopulateGRIDZag", ex.ToString)
             ' Leaving here keeps a Nothing sTable from reaching the binding below, so the grid
             ' stays empty.
