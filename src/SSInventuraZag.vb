@@ -48,6 +48,7 @@ Public Class SSInventuraZag
             CSS.Close()
 
         Catch ex As Exception
+            CSS.Abort()
             Return ""
 
         End Try
@@ -189,6 +190,7 @@ Public Class SSInventuraZag
             CSS.Close()
 
         Catch ex As Exception
+            CSS.Abort()
             WarningMessage(ex.ToString)
             Return -1
 
