@@ -47,10 +47,12 @@ Public Class SSRasporedTroskova
                 Exit Sub
             End If
         Catch ex1 As System.Net.WebException
+            gkClient.Abort()
             retValue = Nothing
             GlobalServiceMessage("SSRasporedTroskova-PopulateGrid", ex1.ToString)
             Exit Sub
         Catch ex As Exception
+            gkClient.Abort()
             retValue = Nothing
             GlobalServiceMessage("SSRasporedTroskova-PopulateGrid2", ex.ToString)
             Exit Sub
@@ -113,6 +115,7 @@ Public Class SSRasporedTroskova
                 Me.StartPosition = CType(GetUser().UserSettings(GetUser().UserID & "|" & Me.Name.ToString & "|StartUp").Value1, System.Windows.Forms.FormStartPosition)
                 Me.ClientSize = New System.Drawing.Size(GetUser().UserSettings(GetUser().UserID & "|" & Me.Name.ToString & "|Size").Value1, GetUser().UserSettings(GetUser().UserID & "|" & Me.Name.ToString & "|Size").Value2)
                 Me.Location = New System.Drawing.Point(GetUser().UserSettings(GetUser().UserID & "|" & Me.Name.ToString & "|Location").Value1, GetUser().UserSettings(GetUser().UserID & "|" & Me.Name.ToString & "|Location").Value2)
+                PG.RestoreLayoutFromXml(putDoXML)
             Catch ex As Exception
             End Try
         End If
@@ -178,6 +181,7 @@ Public Class SSRasporedTroskova
             Next
         Next
 
+        If PG.DataSource Is Nothing Then Exit Sub
         Dim rtValue As DataTable = New DataTable()
         rtValue = DirectCast(PG.DataSource, DataTable).Copy
 
