@@ -172,6 +172,7 @@ Public Class SSSingleForm
             If cKonto.NazivKonta <> "" Then lbnProtukonto.Text = cKonto.NazivKonta
         End If
         If txtKontoPDV.Text <> "" Then
+            If cKonto IsNot Nothing Then cKonto.Dispose()
             cKonto = New classKonta(txtKontoPDV.Text)
             If cKonto.NazivKonta <> "" Then lbnKontoPDV.Text = cKonto.NazivKonta
         End If
@@ -251,7 +252,7 @@ Public Class SSSingleForm
         ZadnjiNalog = classSSSingle.GetZadnjiNalog(LookUpVN.EditValue)
 
         'ako je zadnji nalog u GK veci od zadnjeg naloga u ss onda zadnji nalog dohvacam iz GK
-        If zadnjiNalogGK > ZadnjiNalog Then ZadnjiNalog = zadnjiNalogGK
+        If Val(zadnjiNalogGK) > Val(ZadnjiNalog) Then ZadnjiNalog = zadnjiNalogGK
 
         txtBrojNaloga.Text = ZadnjiNalog
         deDatumNaloga.Text = FormatDateTime(Now(), DateFormat.ShortDate)
@@ -597,7 +598,8 @@ Public Class SSSingleForm
 
         KnjizenjeZavrsneStvari()
 
-        If Knjizenje = -1 Then Sviraj("STAVKA")
+        Knjizenje = -1
+        Sviraj("STAVKA")
     End Function
 
     Private Sub KnjizenjeZavrsneStvari()
