@@ -437,16 +437,17 @@ IzlaziIzSuba:
 
             If myID = -1 Then
                 ' A new row is found by its returned ID, since name sorting decides where it
-                ' lands. An edit keeps the focused row handle.
+                ' lands. An edited row is found the same way.
                 n = GVMarke.LocateByValue(0, colMV_ID, nNoviID)
             Else
-                n = GVMarke.FocusedRowHandle
+                n = GVMarke.LocateByValue(0, colMV_ID, nNoviID)
             End If
 
             GVMarke.SelectRow(n)
             GVMarke.FocusedRowHandle = n
         ElseIf MyGdjaSam = 1 Then
             ' snimaj tip
+            If GVMarke.GetFocusedRowCellValue(colMV_ID) Is Nothing Then Exit Sub
             nMarkaID = GVMarke.GetFocusedRowCellValue(colMV_ID)
 
             ' A type is stored under the focused make. On this exit the panel stays open and
@@ -478,13 +479,14 @@ IzlaziIzSuba:
             If myID = -1 Then
                 n = GVTipovi.LocateByValue(0, colTV_ID, nNoviID)
             Else
-                n = GVTipovi.FocusedRowHandle
+                n = GVTipovi.LocateByValue(0, colTV_ID, nNoviID)
             End If
 
             GVTipovi.SelectRow(n)
             GVTipovi.FocusedRowHandle = n
         ElseIf MyGdjaSam = 2 Then
             ' snimaj model
+            If GVTipovi.GetFocusedRowCellValue(colTV_ID) Is Nothing Then Exit Sub
             nTipID = GVTipovi.GetFocusedRowCellValue(colTV_ID)
 
             ' A model is stored under the focused type. On this exit the panel stays open and
@@ -515,7 +517,7 @@ IzlaziIzSuba:
             If myID = -1 Then
                 n = GVModeli.LocateByValue(0, colMO_ID, nNoviID)
             Else
-                n = GVModeli.FocusedRowHandle
+                n = GVModeli.LocateByValue(0, colMO_ID, nNoviID)
             End If
 
             GVModeli.SelectRow(n)
