@@ -56,7 +56,7 @@ Public Class SVNaloziIzNormi
         Else
             GControl.DataSource = Nothing
         End If
-        DS.Dispose()
+        If Not (DS Is Nothing) Then DS.Dispose()
     End Sub
 
     Private Sub btnIzlaz_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIzlaz.Click
@@ -72,7 +72,7 @@ Public Class SVNaloziIzNormi
         Dim Auto_GID As String = ""
         Auto_GID = NullToPrazno(GView.GetFocusedRowCellValue(colTEM_NAZIV))
         Dim PrijenID As Integer = 0
-        If (MyPosiljalac = "Prijenosnice") Then PrijenID = NullToPrazno(GView.GetFocusedRowCellValue(colID))
+        If (MyPosiljalac = "Prijenosnice") AndAlso NullToPrazno(GView.GetFocusedRowCellValue(colID)) <> "" Then PrijenID = NullToPrazno(GView.GetFocusedRowCellValue(colID))
 
         ' An empty name means no row is focused, so nothing is created. The name is checked for
         ' transfer slips too.
