@@ -14,10 +14,11 @@ Public Class SVNaloziSta
     Friend myVS As Integer = 0
     Friend myDatum As Date = Nothing
     ''' <summary>
-    ''' Set only by Snimi, right after Close. The background stock query checks it before
-    ''' marshalling its result back to the form.
+    ''' Set by Snimi right after Close, and by the exit button before Close. The background stock
+    ''' query checks it before marshalling its result back to the form.
     ''' </summary>
     Private myClosed As Boolean = False
+    Private myStanjeSifra As String = ""
 
     Private Sub SVNaloziSta_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Resursi()
@@ -102,6 +103,7 @@ Public Class SVNaloziSta
                 txtSerBr2.Text = NullToPrazno(Tmp.Rows(0)("SES_SERBR2"))
                 ceIzdatnica.EditValue = NullToNula(Tmp.Rows(0)("SES_IZDATNICA"))
                 LookUpVrstaServisa.EditValue = NullToInt32(Tmp.Rows(0)("SES_VRSTASERVISAID"))
+                If Not IsDBNull(Tmp.Rows(0)("SES_DATUMJAMSTVA")) Then deDatumJamstva.EditValue = Tmp.Rows(0)("SES_DATUMJAMSTVA")
                 Tmp.Dispose()
 
                 Dim A As New classArtikal(txtSifra.Text)
@@ -118,6 +120,7 @@ Public Class SVNaloziSta
 
     Private Sub btnIzlaz_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnIzlaz.Click
         Sviraj("IZLAZ")
+        myClosed = True
         Me.Close()
     End Sub
 
@@ -163,6 +166,7 @@ Public Class SVNaloziSta
                         txtStanje.Text = FormatNumber(0, 2, , , )
                     End If
                     f.Close()
+                    f.Dispose()
                 End If
             End If
             C.Dispose()
@@ -205,6 +209,7 @@ Public Class SVNaloziSta
         If txtSifra.Text <> "" Then
             ' BeginInvoke runs _GetStanje_Async on a thread-pool thread, so InvokeRequired is true
             ' there. The 0D argument is ignored on that path.
+            myStanjeSifra = txtSifra.Text
             Dim _BeginAsync As New UpdateUIDelegat(AddressOf _GetStanje_Async)
             _BeginAsync.BeginInvoke(0D, Nothing, Nothing)
         Else
@@ -224,7 +229,7 @@ Public Class SVNaloziSta
 
             ' Stock depends on myVS and myDatum as set by the caller, not on the service type
             ' chosen in this dialog.
-            rezultat = classServisiVozila.Nalozi_Stanje(txtSifra.Text, gServisiVozilaObjekatID, CShort(myVS), myDatum)
+            rezultat = classServisiVozila.Nalozi_Stanje(myStanjeSifra, gServisiVozilaObjekatID, CShort(myVS), myDatum)
 
             Dim _UpdateUI As New UpdateUIDelegat(AddressOf _GetStanje_Async)
             Dim _args() As Object = {rezultat}
