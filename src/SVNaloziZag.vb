@@ -424,6 +424,7 @@ Public Class SVNaloziZag
                 lbnKupac.Text = ""
             End If
             f.Close()
+            f.Dispose()
 
         End If
         oPartner.Dispose()
@@ -658,14 +659,16 @@ Public Class SVNaloziZag
         End If
 
         str = ""
-        ' Required fields are date, customer, vehicle, driver and the first mechanic; mechanics 2
-        ' and 3 may stay empty. The localized label texts from Resursi double as the field names
-        ' in the message.
+        ' Required fields are date, customer, vehicle, driver, the first mechanic and a whole-number
+        ' DIZ; mechanics 2 and 3 may stay empty. The localized label texts from Resursi double as
+        ' the field names in the message.
         If deDatum.Text = "" Then str = str & lblDatum.Text & vbCrLf
         If txtKupac.Text = "" Then str = str & lblKupac.Text & vbCrLf
         If txtVozilo.Text = "" Then str = str & lblVozilo.Text & vbCrLf
         If txtVozac.Text = "" Then str = str & lblVozac.Text & vbCrLf
         If txtServiser.Text = "" Then str = str & lblServiser.Text & vbCrLf
+        Dim nDiz As Short
+        If Not Short.TryParse(txtDiz.Text, nDiz) Then str = str & lblDiz.Text & vbCrLf
 
         ' Nothing is saved and the form stays open while any required field is missing.
         If str <> "" Then
