@@ -138,7 +138,7 @@ Partial Class SVNormativiForm
     'btnBrisi
     '
     Me.btnBrisi.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-    Me.btnBrisi.DialogResult = System.Windows.Forms.DialogResult.Cancel
+    Me.btnBrisi.DialogResult = System.Windows.Forms.DialogResult.None
     Me.btnBrisi.Location = New System.Drawing.Point(678, 440)
     Me.btnBrisi.Name = "btnBrisi"
     Me.btnBrisi.Size = New System.Drawing.Size(96, 32)
