@@ -419,6 +419,7 @@ Public Class SVNormativiForm
   End Sub
 
   Private Sub Izmjeni()
+    If gOnlineOffLine = 0 Then Return
 
     Dim s As String = ""
 
@@ -442,6 +443,7 @@ Public Class SVNormativiForm
   End Sub
 
   Private Sub Brisi()
+    If gOnlineOffLine = 0 Then Return
 
     Dim s As String = ""
     Dim rez As String = ""
