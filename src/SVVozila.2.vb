@@ -236,7 +236,7 @@ Partial Public Class SVVozila
         cboVrsta.Properties.DisplayMember = "VV_NAZIV"
 
         Dim column As LookUpColumnInfo
-        column = New LookUpColumnInfo("VV_NAZIV", "Oblik", 100)
+        column = New LookUpColumnInfo("VV_NAZIV", "Vrsta", 100)
         ' Each call adds another lookup column, so this must run once per form.
         cboVrsta.Properties.Columns.Add(column)
 
