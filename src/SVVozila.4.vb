@@ -16,11 +16,11 @@ Partial Public Class SVVozila
 
         ' The handles are read once from GetSelectedRows, and each row is removed as a DataRow
         ' object, not by index.
-        For Each pom In GVTablice.GetSelectedRows
+        For Each red As DataRow In Array.ConvertAll(GVTablice.GetSelectedRows, Function(h As Integer) GVTablice.GetDataRow(h))
 
             ' Rows.Remove detaches the row, so the copy sent on save has no trace of it. It is not
             ' sent as a Deleted row.
-            CType(GCTablice.DataSource, DataTable).Rows.Remove(GVTablice.GetDataRow(pom))
+            CType(GCTablice.DataSource, DataTable).Rows.Remove(red)
 
         Next
 
@@ -57,9 +57,9 @@ Partial Public Class SVVozila
 
         Dim pom As Integer
 
-        For Each pom In GVMotor.GetSelectedRows
+        For Each red As DataRow In Array.ConvertAll(GVMotor.GetSelectedRows, Function(h As Integer) GVMotor.GetDataRow(h))
 
-            CType(GCMotor.DataSource, DataTable).Rows.Remove(GVMotor.GetDataRow(pom))
+            CType(GCMotor.DataSource, DataTable).Rows.Remove(red)
 
         Next
 
@@ -71,9 +71,9 @@ Partial Public Class SVVozila
 
         Dim pom As Integer
 
-        For Each pom In GVVlasnici.GetSelectedRows
+        For Each red As DataRow In Array.ConvertAll(GVVlasnici.GetSelectedRows, Function(h As Integer) GVVlasnici.GetDataRow(h))
 
-            CType(GCVlasnici.DataSource, DataTable).Rows.Remove(GVVlasnici.GetDataRow(pom))
+            CType(GCVlasnici.DataSource, DataTable).Rows.Remove(red)
 
         Next
 
@@ -85,9 +85,9 @@ Partial Public Class SVVozila
 
         Dim pom As Integer
 
-        For Each pom In GVVozaci.GetSelectedRows
+        For Each red As DataRow In Array.ConvertAll(GVVozaci.GetSelectedRows, Function(h As Integer) GVVozaci.GetDataRow(h))
 
-            CType(GCVozaci.DataSource, DataTable).Rows.Remove(GVVozaci.GetDataRow(pom))
+            CType(GCVozaci.DataSource, DataTable).Rows.Remove(red)
 
         Next
 
