@@ -223,6 +223,8 @@ Partial Public Class SVVrsteVozila
     ' ********************************************************************************************************
     Private Sub GView_KeyDown(sender As Object, e As KeyEventArgs) Handles GView.KeyDown
 
+        If gOnlineOffLine = 0 Then Exit Sub
+
         Select Case e.KeyCode
 
             Case Keys.Enter
@@ -236,7 +238,7 @@ Partial Public Class SVVrsteVozila
     End Sub
     Private Sub GView_RowClick(sender As Object, e As RowClickEventArgs) Handles GView.RowClick
 
-        If e.Button = MouseButtons.Left And e.Clicks >= 2 Then
+        If e.Button = MouseButtons.Left And e.Clicks >= 2 And gOnlineOffLine <> 0 Then
             ' The auto-filter row has a negative handle, so double-clicking it does not open
             ' editing.
             If e.RowHandle >= 0 Then Izmjeni()
