@@ -285,6 +285,7 @@ Public Class SitniForm
    End Sub
    Private Sub Brisi()
       If Not btnBrisi.Enabled Then Exit Sub
+      If GView.FocusedRowHandle < 0 Then Exit Sub
 
       Dim Sifra As String = CStr(GView.GetRowCellValue(GView.FocusedRowHandle, colSI_SIFRA))
       myRowIndex = 0
@@ -358,9 +359,11 @@ Public Class SitniForm
          NedosajeTekst &= " - " & lblSI_NAZIV.Text & vbNewLine
       End If
       If ceSI_KOL.Text = "" Then
-         NedosajeTekst = modPomocneFunkcije.LR(176, -1) & vbNewLine
+         If NedosajeTekst = "" Then
+            NedosajeTekst = modPomocneFunkcije.LR(176, -1) & vbNewLine
+            cc = ceSI_KOL
+         End If
          NedosajeTekst &= " - " & lblSI_KOL.Text & vbNewLine
-         cc = ceSI_KOL
       End If
 
       If NedosajeTekst <> "" Then
@@ -405,6 +408,8 @@ Public Class SitniForm
          End If
          GView.SelectRow(myRowIndex)
          GView.FocusedRowHandle = myRowIndex
+      Else
+         Exit Sub
       End If
 
       Sviraj("STAVKA")
