@@ -99,6 +99,7 @@ Partial Public Class SkladForm
                     e.Cancel = True
                 End If
                 fPar.Close()
+                fPar.Dispose()
             End If
             Me.cP.Dispose()
         End If
@@ -125,6 +126,7 @@ Partial Public Class SkladForm
                     e.Cancel = True
                 End If
                 fPar.Close()
+                fPar.Dispose()
             End If
             Me.cP.Dispose()
         End If
@@ -152,6 +154,12 @@ Partial Public Class SkladForm
         Me.PopulateLookupPromoKonto()
     End Sub
     Private Sub HandleCallBackComboi(ByVal rezult As IAsyncResult)
+        Dim d As ComboDelegat = CType(rezult.AsyncState, ComboDelegat)
+        Try
+            d.EndInvoke(rezult)
+        Catch ex As Exception
+            If Me.IsHandleCreated Then Me.BeginInvoke(New Action(Sub() GlobalServiceMessage("SkladForm-PopulateComboBoxova", ex.ToString)))
+        End Try
     End Sub
     Private Sub DisplayDataDelegatComboSkladista(ByVal myDT As DataTable)
         ' Clearing the columns first stops repeated loads from adding a second SKL_NAZIV column.
