@@ -43,6 +43,7 @@ Public Class SlanjeEmailaCCForm
             zippedByteArray = oCloudKorisnici.GetAllUsersForFirma(gFirmaGUID)
             oCloudKorisnici.Close()
         Catch ex As Exception
+            oCloudKorisnici.Abort()
             GlobalServiceMessage(Me.GetType().Name & "-" & System.Reflection.MethodBase.GetCurrentMethod.Name, ex.ToString)
         End Try
 
@@ -169,9 +170,9 @@ Public Class SlanjeEmailaCCForm
 
         End If
         ' Typed copy addresses go after the partner addresses. The separator is added only when
-        ' partners were ticked.
+        ' partner addresses were added.
         If stEmailCC <> "" Then
-            If selektiranO.SelectedCount > 0 Then
+            If stEmailsCC.Length > 0 Then
                 stEmailsCC.Append(";" & stEmailCC)
             Else
                 stEmailsCC.Append(stEmailCC)
