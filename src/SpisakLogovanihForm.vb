@@ -39,8 +39,13 @@ Public Class SpisakLogovanihForm
             .ClientCredentials.UserName.Password = gAutoLoginPassword
             .Endpoint.Address = _
                 New System.ServiceModel.EndpointAddress(GetManagementURI("CloudKorisnici"))
-            SpisakLogovanih = .SpisakLogovanihKorisnika(gFirmaGUID).Tables(0)
-            .Close()
+            Try
+                SpisakLogovanih = .SpisakLogovanihKorisnika(gFirmaGUID).Tables(0)
+                .Close()
+            Catch ex As Exception
+                .Abort()
+                WarningMessage("LOC:" & ex.ToString)
+            End Try
         End With
 
         Try
@@ -143,8 +148,8 @@ Public Class SpisakLogovanihForm
                             End If
                         Next
                     Else
-                        ' With one row selected, the name is read from the focused row.
-                        Dim nSTR As String = GView.GetRowCellValue(GView.FocusedRowHandle, colUserName)
+                        ' With one row selected, the name is read from the selected row.
+                        Dim nSTR As String = GView.GetRowCellValue(CType(GView, ColumnView).GetSelectedRows(0), colUserName)
                         user = nSTR
                     End If
                 End If
@@ -164,10 +169,12 @@ Public Class SpisakLogovanihForm
                         New System.ServiceModel.EndpointAddress(GetManagementURI("CloudKorisnici"))
                     Try
                         .ObrisiStareKorisnike(gFirmaGUID, tUser)
+                        .Close()
+                        Call PopulateGrid()
                     Catch ex As Exception
+                        .Abort()
                         WarningMessage("LOC:" & ex.ToString)
                     End Try
-                    .Close()
                 End With
             End If
         End If
