@@ -34,6 +34,7 @@ Public Class StalnaRekapitulacijaReport
                     Exit Sub
                 End If
             Catch ex As Exception
+                trans.Abort()
                 GlobalServiceMessage("StalnaRekalpitulacijaReport", ex.ToString)
                 Exit Sub
             End Try
