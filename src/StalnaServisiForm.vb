@@ -120,6 +120,7 @@ Public Class StalnaServisiForm
         SetHourGlass(True)
         Dim nov_id As String = String.Empty
         nov_id = classSSDnevni.Amortizacija_Stalna(nizSifri, CDate(deOdDat.EditValue), CDate(deDoDat.EditValue))
+        SetHourGlass(False)
         ' Success means a non-blank id that does not start with "ERROR:". Otherwise the form stays
         ' open and the caller is not notified.
         If Not String.IsNullOrWhiteSpace(nov_id) AndAlso Not nov_id.StartsWith("ERROR:") Then
@@ -140,6 +141,7 @@ Public Class StalnaServisiForm
         Dim nov_id As String = String.Empty
         ' Write-off uses only the end date.
         nov_id = classSSDnevni.Rashos_Stalna(nizSifri, CDate(deDoDat.EditValue))
+        SetHourGlass(False)
         If Not String.IsNullOrWhiteSpace(nov_id) AndAlso Not nov_id.StartsWith("ERROR:") Then
             If _PopulateSSDnevniCallback IsNot Nothing Then
                 Dim sBr As String = "RASS-" & nov_id & "-" & Year(CDate(deDoDat.EditValue)).ToString
@@ -155,6 +157,7 @@ Public Class StalnaServisiForm
         SetHourGlass(True)
         Dim nov_id As String = String.Empty
         nov_id = classSSDnevni.AmortizacijaDnevna_Stalna(nizSifri, CDate(deOdDat.EditValue), CDate(deDoDat.EditValue))
+        SetHourGlass(False)
         If Not String.IsNullOrWhiteSpace(nov_id) AndAlso Not nov_id.StartsWith("ERROR:") Then
             If _PopulateSSDnevniCallback IsNot Nothing Then
                 ' Daily depreciation posts under the same "AMOR" prefix and type as period
