@@ -13,13 +13,12 @@ Public Class StatistikaRMPostavke
         btnPrihvati.Text = LR(162, -1)            'Prihvati
     End Sub
     Private Sub Ucitaj()
-        ' The first setting missing from FirmaSettings throws and skips the rest, so those fields
-        ' keep their designer values.
+        ' A setting missing from FirmaSettings is skipped, so its field keeps its designer value.
         Try
-            txtSQLServer.Text = FirmaSettings(FirmaSettingsEnum.OLAP_SQLServer.ToString).Value1
-            txtUserID.Text = FirmaSettings(FirmaSettingsEnum.OLAP_UID.ToString).Value1
-            txtPassword.Text = FirmaSettings(FirmaSettingsEnum.OLAP_PASS.ToString).Value1
-            txtBaza.Text = FirmaSettings(FirmaSettingsEnum.OLAP_DATABASE.ToString).Value1
+            If FirmaSettings.Contains(FirmaSettingsEnum.OLAP_SQLServer.ToString) Then txtSQLServer.Text = FirmaSettings(FirmaSettingsEnum.OLAP_SQLServer.ToString).Value1
+            If FirmaSettings.Contains(FirmaSettingsEnum.OLAP_UID.ToString) Then txtUserID.Text = FirmaSettings(FirmaSettingsEnum.OLAP_UID.ToString).Value1
+            If FirmaSettings.Contains(FirmaSettingsEnum.OLAP_PASS.ToString) Then txtPassword.Text = FirmaSettings(FirmaSettingsEnum.OLAP_PASS.ToString).Value1
+            If FirmaSettings.Contains(FirmaSettingsEnum.OLAP_DATABASE.ToString) Then txtBaza.Text = FirmaSettings(FirmaSettingsEnum.OLAP_DATABASE.ToString).Value1
         Catch
         End Try
     End Sub
@@ -29,6 +28,7 @@ Public Class StatistikaRMPostavke
     Private Sub btnPrihvati_Click(sender As Object, e As EventArgs) Handles btnPrihvati.Click
         ' Each setting is saved in its own Try so that a failure on one still lets the following
         ' ones be stored.
+        Dim sGreske As String = ""
         Try
             If FirmaSettings.Contains(FirmaSettingsEnum.OLAP_SQLServer.ToString) = True Then
                 FirmaSettings(FirmaSettingsEnum.OLAP_SQLServer.ToString).Value1 = txtSQLServer.Text
@@ -43,7 +43,8 @@ Public Class StatistikaRMPostavke
                 FirmaSettings.Add(A, FirmaSettingsEnum.OLAP_SQLServer.ToString)
             End If
             SnimiPromjeneFirmaSettings(0, FirmaSettingsEnum.OLAP_SQLServer.ToString)
-        Catch
+        Catch ex As Exception
+            sGreske &= ex.Message & vbCrLf
         End Try
         Try
             If FirmaSettings.Contains(FirmaSettingsEnum.OLAP_UID.ToString) = True Then
@@ -57,7 +58,8 @@ Public Class StatistikaRMPostavke
                 FirmaSettings.Add(A, FirmaSettingsEnum.OLAP_UID.ToString)
             End If
             SnimiPromjeneFirmaSettings(0, FirmaSettingsEnum.OLAP_UID.ToString)
-        Catch
+        Catch ex As Exception
+            sGreske &= ex.Message & vbCrLf
         End Try
         Try
             If FirmaSettings.Contains(FirmaSettingsEnum.OLAP_PASS.ToString) = True Then
@@ -71,7 +73,8 @@ Public Class StatistikaRMPostavke
                 FirmaSettings.Add(A, FirmaSettingsEnum.OLAP_PASS.ToString)
             End If
             SnimiPromjeneFirmaSettings(0, FirmaSettingsEnum.OLAP_PASS.ToString)
-        Catch
+        Catch ex As Exception
+            sGreske &= ex.Message & vbCrLf
         End Try
         Try
             If FirmaSettings.Contains(FirmaSettingsEnum.OLAP_DATABASE.ToString) = True Then
@@ -85,10 +88,14 @@ Public Class StatistikaRMPostavke
                 FirmaSettings.Add(A, FirmaSettingsEnum.OLAP_DATABASE.ToString)
             End If
             SnimiPromjeneFirmaSettings(0, FirmaSettingsEnum.OLAP_DATABASE.ToString)
-        Catch
+        Catch ex As Exception
+            sGreske &= ex.Message & vbCrLf
         End Try
-        ' Runs even if some saves failed, since every error above is swallowed; the caller is
-        ' notified before the form closes.
+        If sGreske <> "" Then
+            WarningMessage(sGreske)
+            Exit Sub
+        End If
+        ' Runs only when every save succeeded; the caller is notified before the form closes.
         If Not MyCallBack Is Nothing Then
             MyCallBack.Invoke()
         End If
