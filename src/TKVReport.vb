@@ -31,7 +31,9 @@ Public Class TKVReport
             End If
 
         Catch ex As Exception
+            eraSQL.Abort()
             GlobalServiceMessage("TKVReport", ex.ToString)
+            Exit Sub
         End Try
 
         ' The report and all bindings use the RobnoTablica member, so that table must come back
@@ -101,8 +103,8 @@ Public Class TKVReport
         lblUkupno.Text = LR(557, -1)
         lblOvastena.Text = LR(2238, -1)
         lblSaldoNV.Text = LR(485, -1) & " " & LR(741, -1)
-        ' This runs after the warehouse branch, so this caption is what prints in every case.
-        lblSaldoVPV.Text = LR(485, -1) & " " & LR(1209, -1)
+        ' This runs after the warehouse branch and keeps the gross caption for wholesale warehouses.
+        If Not isVPC Then lblSaldoVPV.Text = LR(485, -1) & " " & LR(1209, -1)
 
         lblDatumMjesto.Text = GetFirma.GradIme & ", " & FormatDateTime(Now(), DateFormat.ShortDate)
 
