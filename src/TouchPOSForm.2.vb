@@ -43,7 +43,7 @@ Partial Public Class TouchPOSForm
         ' A non-empty sMessage means the send failed and no reply is expected, so the watcher is
         ' dropped.
         If Not String.IsNullOrEmpty(sMessage) Then
-            fswIn.Dispose()
+            If fswIn IsNot Nothing Then fswIn.Dispose()
         End If
 
 
@@ -69,7 +69,7 @@ Partial Public Class TouchPOSForm
         cCONFIG.PrintRacunaPOS(myKupac, RFZaReklamirani, DTStavke, DTNP, ModelS, BrojRacuna, "", sMessage)
         cCONFIG.Dispose()
         If Not String.IsNullOrEmpty(sMessage) Then
-            fswIn.Dispose()
+            If fswIn IsNot Nothing Then fswIn.Dispose()
         End If
 
     End Sub
@@ -91,7 +91,7 @@ Partial Public Class TouchPOSForm
         cERP.PrintRacunaPOS(myKupac, RFZaReklamirani, DTStavke, DTNP, BrojRacuna, "", sMessage)
         cERP.Dispose()
         If Not String.IsNullOrEmpty(sMessage) Then
-            fswIn.Dispose()
+            If fswIn IsNot Nothing Then fswIn.Dispose()
         End If
 
     End Sub
@@ -287,15 +287,21 @@ Partial Public Class TouchPOSForm
 
         Else
             Dim brojacProvjera As Integer = 0
-            ' Retries until the file has content. Only a read that completes counts towards the
-            ' limit of 10 reads about 200 ms apart (roughly 2 seconds). A read that throws is
-            ' logged and sets errorGreska instead.
+            ' Retries until the file has content. Every read counts towards the limit of 10
+            ' reads about 200 ms apart (roughly 2 seconds). A read that throws is also logged
+            ' and sets errorGreska.
             While sadrzajFajla = ""
                 Try
                     sadrzajFajla = File.ReadAllText(e.FullPath)
                     brojacProvjera += 1
                     If brojacProvjera >= 10 Then
                         ErrorMessage("GREŠKA:Ne može se pročitati datoteka odgovora!")
+                        fswIn.Dispose()
+                        If _SlusamKojiTipUredjaja = 8 Then
+                            configZavrsioRacun = True
+                            _SetOslobodiConfig = AddressOf OslobodiConfigOdCekanja
+                            Me.Invoke(_SetOslobodiConfig, New Object() {1})
+                        End If
                         Exit Sub
                     End If
                     vrijemePrint = Now
@@ -306,6 +312,9 @@ Partial Public Class TouchPOSForm
                 Catch ex As Exception
                     ErrorLog("clasaFiskalnihSlusanja", "fswIn_Created", String.Format("{0}---{1}", brojacProvjera, ex.Message))
                     errorGreska = True
+                    brojacProvjera += 1
+                    If brojacProvjera >= 10 Then Exit While
+                    Thread.Sleep(200)
                 End Try
             End While
 
@@ -347,7 +356,7 @@ Partial Public Class TouchPOSForm
                 ElseIf _SlusamKojiTipUredjaja = 1 Then
                     Dim indexError = sadrzajFajla.IndexOf("ERROR:")
                     If Not indexError = -1 Then
-                        WarningMessage(sadrzajFajla.Substring(indexError + 4))
+                        WarningMessage(sadrzajFajla.Substring(indexError + 6))
                     Else
                         Dim indexBf As Integer
                         If _JeLiReklamirani = False Then
@@ -463,6 +472,7 @@ Partial Public Class TouchPOSForm
                 brojacAnova += 1
                 If brojacAnova >= 10 Then
                     ErrorMessage("GREŠKA:Ne može se pročitati datoteka odgovora!")
+                    fswIn.Dispose()
                     Exit Sub
                 End If
                 vrijemePrint = Now
@@ -473,6 +483,9 @@ Partial Public Class TouchPOSForm
             Catch ex As Exception
                 ErrorLog("clasaFiskalnihSlusanja", "fswIn_Renamed", String.Format("{0}---{1}", brojacAnova, ex.Message))
                 errorGreska = True
+                brojacAnova += 1
+                If brojacAnova >= 10 Then Exit While
+                Thread.Sleep(200)
             End Try
         End While
 
@@ -488,8 +501,7 @@ Partial Public Class TouchPOSForm
                 Dim brojCijeli = podstring.Substring(1, 6)
 
                 Dim rezulBroj As Integer = -1
-                Integer.TryParse(brojCijeli, rezulBroj)
-                If Not rezulBroj = -1 Then
+                If Integer.TryParse(brojCijeli, rezulBroj) Then
                     _SetBFCallback = AddressOf UbaciBFuFakturu
                     Me.Invoke(_SetBFCallback, New Object() {_uFAZID, Integer.Parse(CStr(rezulBroj))})
                     uspjesnoSnimljenBF = True
