@@ -98,6 +98,11 @@ Partial Public Class TouchPOSForm
                     End If
 
                     myKupac.KupacUpozorenje = clMyKupac.Upozorenje
+                    myKupac.JIB = clMyKupac.JIB
+                    myKupac.PIB = clMyKupac.PIB_LK
+                    myKupac.ZIP = clMyKupac.Zip
+                    myKupac.Adresa = clMyKupac.Ulica
+                    myKupac.Grad = clMyKupac.GradIme
                     myKupac.TipPartnera = clMyKupac.TipPartnera
                     myKupac.PravnoFizicko = clMyKupac.TIP
                     clMyKupac.Dispose()
