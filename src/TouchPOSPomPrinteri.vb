@@ -73,8 +73,8 @@ Public Class TouchPOSPomPrinteri
             ' btnSnimiTrenutni are what gets saved.
             myDT = DirectCast(GCC.DataSource, DataTable)
 
-            myDT.Columns.Add("SKG_SKLADISTE", GetType(Short))
-            myDT.Columns.Add("SKG_KASA", GetType(Short))
+            If Not myDT.Columns.Contains("SKG_SKLADISTE") Then myDT.Columns.Add("SKG_SKLADISTE", GetType(Short))
+            If Not myDT.Columns.Contains("SKG_KASA") Then myDT.Columns.Add("SKG_KASA", GetType(Short))
 
             For i As Integer = 0 To myDT.Rows.Count - 1
 
@@ -250,7 +250,7 @@ Public Class TouchPOSPomPrinteri
                 ' Focus moves to the next row so groups can be set one after another; this raises
                 ' FocusedRowChanged, which refills the editors from that row when the list
                 ' checkbox is on.
-                If InRow < gView.RowCount Then
+                If InRow < gView.RowCount - 1 Then
                     gView.FocusedRowHandle = InRow + 1
                     gView.SelectRow(InRow + 1)
                     GCC.ForceInitialize()
