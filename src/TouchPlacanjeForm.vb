@@ -538,6 +538,7 @@ Public Class TouchPlacanjeForm
                         sbNarudzba.Append("-"c, SirinaStampe)
                         sbNarudzba.Append(Environment.NewLine)
                     Else
+                        str_grupa = String.Empty
                         For j = 1 To SirinaStampe
                             If j Mod 2 = 0 Then
                                 str_grupa &= " "
@@ -592,6 +593,7 @@ Public Class TouchPlacanjeForm
                         sbNarudzba.Append("-"c, SirinaStampe)
                         sbNarudzba.Append(Environment.NewLine)
                     Else
+                        str_grupa = String.Empty
                         For j = 1 To SirinaStampe
                             If j Mod 2 = 0 Then
                                 str_grupa &= " "
@@ -633,8 +635,8 @@ Public Class TouchPlacanjeForm
 
     ''' <summary>
     ''' Coin buttons carry tags with a leading zero ("05" is 0.50, "02" is 0.20, "01" is 0.10, "005"
-    ''' is 0.05) because CDec("05") would read as 5. Any other string that starts with "0",
-    ''' including the "0" passed by txtKupac_Validated, adds nothing and only recomputes the change.
+    ''' is 0.05) because CDec("05") would read as 5. Any other string that starts with "0" is added
+    ''' as its value, so the "0" passed by txtKupac_Validated adds nothing and only recomputes the change.
     ''' </summary>
     Private Sub Preracun(ByVal dodajIznos As String, ByVal bSaBrisanjem As Boolean)
         Dim myuplaceno As Decimal = ceUplaceno.EditValue
@@ -647,6 +649,7 @@ Public Class TouchPlacanjeForm
                 Case "02" : myuplaceno += CDec(0.2)
                 Case "01" : myuplaceno += CDec(0.1)
                 Case "005" : myuplaceno += CDec(0.05)
+                Case Else : myuplaceno += CDec(dodajIznos)
             End Select
         Else
             myuplaceno += CDec(dodajIznos)
@@ -700,6 +703,7 @@ Public Class TouchPlacanjeForm
         End If
 
         PartnerForma.Close()
+        PartnerForma.Dispose()
     End Sub
 
     Private oldKupac As String
@@ -895,6 +899,7 @@ Public Class TouchPlacanjeForm
                 isVrijednostDobrodosla = False
             End If
             pf.Close()
+            pf.Dispose()
         End If
 
         If isVrijednostDobrodosla Then
@@ -989,7 +994,7 @@ Public Class TouchPlacanjeForm
     End Sub
     ''' <summary>
     ''' Each row gets the discount the pricing policy gives the current customer for its item. Only
-    ''' rows with a non-zero discount are recalculated. Rows whose discount comes out 0 keep the
+    ''' rows whose new or current discount is non-zero are recalculated. Other rows keep the
     ''' values they already had.
     ''' </summary>
     Private Sub PreracunSvihPopusta()
@@ -999,7 +1004,7 @@ Public Class TouchPlacanjeForm
         For i As Integer = 0 To CType(GCC.DataSource, DataTable).Rows.Count - 1
             tmpDR = classCjenovnik.ArtikalInfoPoCjenovniku_LINQ(CType(GCC.DataSource, DataTable).Rows(i)("RMS_SIFRA"), mySkladiste)
             popr = New classPolitike.classPopust(myKupac.Kupac, CType(GCC.DataSource, DataTable).Rows(i)("RMS_SIFRA"), Now, myKupac.TipPartnera, NullToPrazno(tmpDR("ART_PROIZVID")), NullToPrazno(tmpDR("ART_MARKA")), NullToNula(tmpDR("ART_GRUPA")).ToString(), NullToPrazno(tmpDR("ART_RANG")), 0, eVrstaDokumenta.Faktura, CInt(mySkladiste), tmpDR("SKC_NC"), tmpDR("SKC_CIJENABEZ"), tmpDR("SKC_CIJENASA"))
-            If popr.PopustUkupno <> 0 Then
+            If popr.PopustUkupno <> 0 OrElse NullToNula(CType(GCC.DataSource, DataTable).Rows(i)("RMS_POPUSTPOS")) <> 0 Then
 
                 clSta = New classRMSta()
 
