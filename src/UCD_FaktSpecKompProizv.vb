@@ -24,6 +24,7 @@ Public Class UCD_FaktSpecKompProizv
                 Exit Sub
             End If
         Catch ex As Exception
+            dsoCloud.Abort()
             GlobalServiceMessage("UCD_FaktSpecKompProizv", ex.ToString)
             Exit Sub
         End Try
