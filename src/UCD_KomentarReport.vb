@@ -24,9 +24,11 @@ Public Class UCD_KomentarReport
                 Exit Sub
             End If
         Catch ex As System.ServiceModel.CommunicationException
+            srvUCD2.Abort()
             WarningMessage(ex.ToString)
             Exit Sub
         Catch ex As Exception
+            srvUCD2.Abort()
             GlobalServiceMessage("UCD_KomentarReport", ex.ToString)
             Exit Sub
         End Try
