@@ -20,7 +20,9 @@ Public Class UCD_Skart
                 WarningMessage(ErrorText) : Exit Sub
             End If
         Catch ex As Exception
+            RemoteServis.Abort()
             GlobalServiceMessage("UCD_Skart", ex.ToString())
+            Exit Sub
         End Try
 
         FixedResursi()
