@@ -943,7 +943,7 @@ Partial Class UgovorSpecifikacijaReport
         'lblZDR
         '
         lblZDR.Borders = DevExpress.XtraPrinting.BorderSide.Bottom
-        lblZDR.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "UgovorOD.ZDR")})
+        lblZDR.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "UgovorOD.ZDR", "{0:n2}")})
         lblZDR.LocationFloat = New DevExpress.Utils.PointFloat(610.58!, 299.8613!)
         lblZDR.Name = "lblZDR"
         lblZDR.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
