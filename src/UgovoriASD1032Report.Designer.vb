@@ -764,7 +764,7 @@ Partial Class UgovoriASD1032Report
         Me.tot15.StylePriority.UsePadding = False
         Me.tot15.StylePriority.UseTextAlignment = False
         XrSummary1.FormatString = "{0:n2}"
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.tot15.Summary = XrSummary1
         Me.tot15.Text = "tot15"
         Me.tot15.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -786,7 +786,7 @@ Partial Class UgovoriASD1032Report
         Me.tot14.StylePriority.UsePadding = False
         Me.tot14.StylePriority.UseTextAlignment = False
         XrSummary2.FormatString = "{0:n2}"
-        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.tot14.Summary = XrSummary2
         Me.tot14.Text = "tot14"
         Me.tot14.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -808,7 +808,7 @@ Partial Class UgovoriASD1032Report
         Me.tot13.StylePriority.UsePadding = False
         Me.tot13.StylePriority.UseTextAlignment = False
         XrSummary3.FormatString = "{0:n2}"
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.tot13.Summary = XrSummary3
         Me.tot13.Text = "tot13"
         Me.tot13.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -830,7 +830,7 @@ Partial Class UgovoriASD1032Report
         Me.tot12.StylePriority.UsePadding = False
         Me.tot12.StylePriority.UseTextAlignment = False
         XrSummary4.FormatString = "{0:n2}"
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.tot12.Summary = XrSummary4
         Me.tot12.Text = "tot12"
         Me.tot12.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -852,7 +852,7 @@ Partial Class UgovoriASD1032Report
         Me.tot11.StylePriority.UsePadding = False
         Me.tot11.StylePriority.UseTextAlignment = False
         XrSummary5.FormatString = "{0:n2}"
-        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.tot11.Summary = XrSummary5
         Me.tot11.Text = "tot11"
         Me.tot11.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
