@@ -898,7 +898,7 @@ Partial Class UgovoriAUG1031Report
         Me.tot9.StylePriority.UsePadding = False
         Me.tot9.StylePriority.UseTextAlignment = False
         XrSummary1.FormatString = "{0:n2}"
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.tot9.Summary = XrSummary1
         Me.tot9.Text = "tot9"
         Me.tot9.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -920,7 +920,7 @@ Partial Class UgovoriAUG1031Report
         Me.tot15.StylePriority.UsePadding = False
         Me.tot15.StylePriority.UseTextAlignment = False
         XrSummary2.FormatString = "{0:n2}"
-        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.tot15.Summary = XrSummary2
         Me.tot15.Text = "tot15"
         Me.tot15.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -942,7 +942,7 @@ Partial Class UgovoriAUG1031Report
         Me.tot14.StylePriority.UsePadding = False
         Me.tot14.StylePriority.UseTextAlignment = False
         XrSummary3.FormatString = "{0:n2}"
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.tot14.Summary = XrSummary3
         Me.tot14.Text = "tot14"
         Me.tot14.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -964,7 +964,7 @@ Partial Class UgovoriAUG1031Report
         Me.tot13.StylePriority.UsePadding = False
         Me.tot13.StylePriority.UseTextAlignment = False
         XrSummary4.FormatString = "{0:n2}"
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.tot13.Summary = XrSummary4
         Me.tot13.Text = "tot13"
         Me.tot13.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -986,7 +986,7 @@ Partial Class UgovoriAUG1031Report
         Me.tot12.StylePriority.UsePadding = False
         Me.tot12.StylePriority.UseTextAlignment = False
         XrSummary5.FormatString = "{0:n2}"
-        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.tot12.Summary = XrSummary5
         Me.tot12.Text = "tot12"
         Me.tot12.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -1008,7 +1008,7 @@ Partial Class UgovoriAUG1031Report
         Me.tot11.StylePriority.UsePadding = False
         Me.tot11.StylePriority.UseTextAlignment = False
         XrSummary6.FormatString = "{0:n2}"
-        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.tot11.Summary = XrSummary6
         Me.tot11.Text = "tot11"
         Me.tot11.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -1030,7 +1030,7 @@ Partial Class UgovoriAUG1031Report
         Me.tot10.StylePriority.UsePadding = False
         Me.tot10.StylePriority.UseTextAlignment = False
         XrSummary7.FormatString = "{0:n2}"
-        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.tot10.Summary = XrSummary7
         Me.tot10.Text = "tot10"
         Me.tot10.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
