@@ -60,7 +60,7 @@ Partial Public Class UgovoriJS3320Report
 
             ' An empty result table throws at Rows(0). The Catch below then shows the exception
             ' text in the title.
-            If Not ds.Tables(0).Rows(0).Item("DATUM") Is Nothing Then
+            If Not IsDBNull(ds.Tables(0).Rows(0).Item("DATUM")) Then
                 ' The payment date falls back to the contract date, so the CDate call below does
                 ' not fail on an empty value.
                 If NullToPrazno(ds.Tables(0).Rows(0).Item("DATUMISPLATE")) = "" Then
@@ -121,6 +121,7 @@ Partial Public Class UgovoriJS3320Report
             PlateDataSet1.Tables.Add(ds.Tables(0).Copy())
             ds.Dispose()
         Catch ex As Exception
+            ws.Abort()
             ' The exception text replaces any service message and ends up in the title.
             WSMessage = ex.ToString
         End Try
