@@ -295,7 +295,11 @@ Partial Public Class UgovoriODForm
                 ceVoda.EditValue = FormatNumber(0, 2)
             End If
 
-            ceOsnovicaPoreza.EditValue = FormatNumber(CDec(ceOsnovica.EditValue) - CDec(cePIO.EditValue) - CDec(ceZDR.EditValue) - CDec(ceNepogode.EditValue) - CDec(ceVoda.EditValue), 2)
+            If rgVrsta.EditValue = 1 Then
+                ceOsnovicaPoreza.EditValue = FormatNumber(CDec(ceOsnovica.EditValue), 2)
+            Else
+                ceOsnovicaPoreza.EditValue = FormatNumber(CDec(ceOsnovica.EditValue) - CDec(cePIO.EditValue) - CDec(ceZDR.EditValue) - CDec(ceNepogode.EditValue) - CDec(ceVoda.EditValue), 2)
+            End If
             cePorez.EditValue = FormatNumber((CDec(ceOsnovicaPoreza.EditValue) * CDec(cePorezPosto.EditValue)) / 100, 2)
             ceBrutoII.EditValue = FormatNumber(CDec(ceBruto.EditValue), 2)
         End If
