@@ -27,7 +27,7 @@ Public Class UgovoriPDNReport
             Dim ds As DataSet = VMPlate.UgovoriOD_PrintObrazaca(gFirmaGUID, 9, NizUgovora, Poruka)
             VMPlate.Close()
 
-            If ds.Tables(0).Rows(0).Item("DATUM") IsNot Nothing Then
+            If ds.Tables(0).Rows.Count > 0 AndAlso Not IsDBNull(ds.Tables(0).Rows(0).Item("DATUM")) Then
 
 
                 ' An empty payment date falls back to the contract date so the Date conversion
@@ -69,6 +69,7 @@ Public Class UgovoriPDNReport
 
 
         Catch ex As Exception
+            VMPlate.Abort()
             Poruka = ex.ToString()
 
         End Try
