@@ -437,11 +437,13 @@ Partial Public Class UgovoriTemplateSingle
                 ds = bcs.UT_LoadFields(gFirmaGUID, myID)
             Catch ex As Exception
                 WarningMessage(ex.ToString)
+                REC.EndUpdate()
+                REC.Visible = True
                 Exit Sub
             Finally
-                ' Finally also runs on the Exit Sub in Catch, so the client is closed on both the
-                ' success and the error path.
-                bcs.Close()
+                ' Finally also runs on the Exit Sub in Catch, so the client is released on both the
+                ' success and the error path. A faulted client is aborted instead of closed.
+                If bcs.State = System.ServiceModel.CommunicationState.Faulted Then bcs.Abort() Else bcs.Close()
             End Try
             ' A template is loaded only when the first result table has a row with a non-empty
             ' UT_TEMPLATE. Otherwise the editor keeps its current content.
@@ -467,13 +469,17 @@ Partial Public Class UgovoriTemplateSingle
                 ds_P = bcs_P.UT_Print(gFirmaGUID, myPrint_Tip, myPrint_Zags, myError_P)
                 If myError_P <> "" Then
                     WarningMessage(myError_P)
+                    REC.EndUpdate()
+                    REC.Visible = True
                     Exit Sub
                 End If
             Catch ex As Exception
                 WarningMessage(ex.ToString)
+                REC.EndUpdate()
+                REC.Visible = True
                 Exit Sub
             Finally
-                bcs_P.Close()
+                If bcs_P.State = System.ServiceModel.CommunicationState.Faulted Then bcs_P.Abort() Else bcs_P.Close()
             End Try
             ' Shows the merged values in place of the field codes.
             REC.Options.MailMerge.ViewMergedData = True '-> TO PRIKAZUJE KAO MAILMERGE / Ovaj disable editing za ovaj neki prikaz
