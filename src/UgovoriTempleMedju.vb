@@ -49,9 +49,13 @@ Public Class UgovoriTempleMedju
             WarningMessage(ex.ToString)
             Exit Sub
         Finally
-            ' The client closes on success and failure alike; after a failure the grid stays
+            ' The client is released on success and failure alike; after a failure the grid stays
             ' empty.
-            BLService.Close()
+            If BLService.State = System.ServiceModel.CommunicationState.Faulted Then
+                BLService.Abort()
+            Else
+                BLService.Close()
+            End If
 
         End Try
 
