@@ -153,6 +153,7 @@ Partial Public Class UgovoriTenderiForm
                 .DocID = MyID
                 .SetDocCallback = New SetPartnerDelegat(AddressOf UploadIztempCallback)
                 .ShowDialog()
+                .Dispose()
             End With
         End If
     End Sub
@@ -482,17 +483,6 @@ Handles btnSnimiIzgled.ItemClick
         dRowZag("UG_TIP") = myTip
         dRowZag("UG_BUDZKONTO") = txtKonto.Text
 
-        ' zove se servis na kraju ovog posla
-        Dim Sr As New classServisiRMSnimiAsync(Me, 0, Name)
-
-        'Snimi u bazu
-        SnimiZagThread = New Thread(Sub() Sr.SnimiZaglavljeASYNC(dRowZag)) With {
-            .Name = "TenderiSnimiZag",
-            .IsBackground = True
-        }
-        SnimiZagThread.Start()
-        System.Windows.Forms.Cursor.Current = Cursors.Default
-
         If isNew Then
             'promjenio vrijednost varijable isLoading na TRUE
             isLoading = True
@@ -503,6 +493,17 @@ Handles btnSnimiIzgled.ItemClick
             myFazRowIndex = GVZag.LocateByValue(0, colUG_ID, zagid)
             GVZag.FocusedRowHandle = myFazRowIndex
         End If
+
+        ' zove se servis na kraju ovog posla
+        Dim Sr As New classServisiRMSnimiAsync(Me, 0, Name)
+
+        'Snimi u bazu
+        SnimiZagThread = New Thread(Sub() Sr.SnimiZaglavljeASYNC(dRowZag)) With {
+            .Name = "TenderiSnimiZag",
+            .IsBackground = True
+        }
+        SnimiZagThread.Start()
+        System.Windows.Forms.Cursor.Current = Cursors.Default
 
         ' Runs only when the first header is added to an empty table.
         If isNew AndAlso dtZag.Rows.Count < 2 Then
