@@ -283,6 +283,7 @@ Partial Public Class UgovoriTenderiForm
                 e.Cancel = True
             End If
             frm.Close()
+            frm.Dispose()
         End If
         ' cKonto is disposed on both the found and the search path.
         cKonto.Dispose()
@@ -459,6 +460,12 @@ Partial Public Class UgovoriTenderiForm
                             SetHourGlass(False)
                             GlobalServiceMessage("tbrNeRealSta_ImportExcel_Novi", ex.ToString)
                             Exit Sub
+                        Finally
+                            If ws.State = System.ServiceModel.CommunicationState.Faulted Then
+                                ws.Abort()
+                            Else
+                                ws.Close()
+                            End If
                         End Try
                         PopulateGridStavke(who)
                     Catch ex As Exception
