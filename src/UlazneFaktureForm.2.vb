@@ -242,6 +242,7 @@ Partial Public Class UlazneFaktureForm
                 Exit Sub
             End If
         Catch ex As Exception
+            _CLD.Abort()
             GlobalServiceMessage("UlazneFaktureForm", ex.ToString)
         End Try
 
@@ -317,8 +318,11 @@ Partial Public Class UlazneFaktureForm
         _CLD.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudGK"))
         Try
             msgErr = _CLD.UF_Brisi(gFirmaGUID, myID)
+            _CLD.Close()
         Catch ex As Exception
+            _CLD.Abort()
             GlobalServiceMessage(Me.GetType.Name & "-" & System.Reflection.MethodInfo.GetCurrentMethod.Name, ex.ToString())
+            Exit Sub
         End Try
         ' The local row is removed only when the service returned an empty message.
         If Not String.IsNullOrEmpty(msgErr) Then Exit Sub
