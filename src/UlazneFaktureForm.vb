@@ -292,6 +292,7 @@ Partial Public Class UlazneFaktureForm
 
         Catch ex As Exception
 
+            BLLine.Abort()
             GlobalServiceMessage(MyBase.GetType.Name & "-" & System.Reflection.MethodBase.GetCurrentMethod.Name, ex.ToString)
 
         End Try
