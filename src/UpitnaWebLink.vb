@@ -359,6 +359,7 @@ Public Class UpitnaWebLink
                 Exit Sub
             End If
         Catch ex As Exception
+            client.Abort()
             GlobalServiceMessage("Local: UpitnaWebLink-Export_1", ex.ToString)
             Exit Sub
         End Try
@@ -384,6 +385,7 @@ Public Class UpitnaWebLink
                 Exit Sub
             End If
         Catch ex As Exception
+            client.Abort()
             GlobalServiceMessage("Local: UpitnaWebLink-Export_2", ex.ToString)
             Exit Sub
         End Try
@@ -416,6 +418,7 @@ Public Class UpitnaWebLink
                 Exit Sub
             End If
         Catch ex As Exception
+            client.Abort()
             GlobalServiceMessage("Local: UpitnaWebLink-Export_3", ex.ToString)
             Exit Sub
         End Try
