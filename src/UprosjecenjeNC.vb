@@ -130,6 +130,7 @@ Public Class UprosjecenjeNC
 
             If lastError <> "" Then
                 GlobalServiceMessage("UprosjecenjeNC-PopulateNalozi", "Service:" & lastError)
+                myCloudRMServisi.Abort()
                 Exit Sub
             Else
                 myCloudRMServisi.Close()
@@ -137,6 +138,7 @@ Public Class UprosjecenjeNC
 
         Catch ex As Exception
             GlobalServiceMessage("UprosjecenjeNC-PopulateNalozi", "Local:" & ex.Message)
+            myCloudRMServisi.Abort()
             Exit Sub
         End Try
 
@@ -177,6 +179,7 @@ Public Class UprosjecenjeNC
             DT = myCloudRMServisi.UprosjecenjeNC_PopulateGrid(gFirmaGUID, K, N, D, gLanguage, cbSveStavke.Checked, lastError).Tables(0)
             If lastError <> "" Then
                 GlobalServiceMessage("UprosjecenjeNC-PopulateGrid", "Service:" & lastError)
+                myCloudRMServisi.Abort()
                 Exit Sub
             Else
                 myCloudRMServisi.Close()
@@ -184,6 +187,7 @@ Public Class UprosjecenjeNC
 
         Catch ex As Exception
             GlobalServiceMessage("UprosjecenjeNC-PopulateGrid", "Local:" & ex.Message)
+            myCloudRMServisi.Abort()
             Exit Sub
         End Try
 
@@ -378,7 +382,9 @@ Public Class UprosjecenjeNC
 
     End Sub
     Private Sub Multi_Knjizenje()
-        Dim bK As Integer = InputBox("Koliko od tekućeg?", "BROJ NALOGA", 1)
+        Dim bKs As String = InputBox("Koliko od tekućeg?", "BROJ NALOGA", 1)
+        If bKs = "" Then Exit Sub
+        Dim bK As Integer = CInt(bKs)
         Dim dsT As Date = Now
         Dim cnt As Integer = 0
         Dim lastRow As Integer = GViewTree.FocusedRowHandle + bK
@@ -531,6 +537,7 @@ Public Class UprosjecenjeNC
 
         For cnt = 0 To GView.RowCount - 1
 
+            wVPC = 0
             array(0) = GView.GetRowCellValue(cnt, colSklad)
             array(1) = GView.GetRowCellValue(cnt, colSifra)
             row = classCjenovnik.cacheSkladCijene.Rows.Find(array)
@@ -659,10 +666,18 @@ Public Class UprosjecenjeNC
         Catch
 
         End Try
-        ' In multi mode the opening-balance document is skipped without a prompt. The focus is not
-        ' advanced, so later iterations read the same row again.
+        ' In multi mode the opening-balance document is skipped without a prompt. The focus then
+        ' moves to the next row, as after a save.
         If VN = "POST" Then
-            If isMulti Then Exit Sub
+            If isMulti Then
+                myLoading = True
+                GViewTree.ClearSelection()
+                GViewTree.SelectRow(GViewTree.FocusedRowHandle + 1)
+                GViewTree.FocusedRowHandle = GViewTree.FocusedRowHandle + 1
+                PopulateGrid()
+                myLoading = False
+                Exit Sub
+            End If
             If MsgBox("Ovo je nalog početnog stanja koji možda postoji u Glavnoj Knjizi. Ako je ovaj nalog pod drugim brojem obrišite ga iz Dnevnika GK nakon ove operacije. Da li ste sigurani da želite nastaviti", MsgBoxStyle.YesNo, "POTVRDA") = MsgBoxResult.No Then Exit Sub
 
         End If
