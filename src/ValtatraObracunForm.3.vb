@@ -1141,7 +1141,9 @@ Partial Public Class ValtatraObracunForm
                                             .dtTest7 = dtResult}
         ' ShowDialog blocks until the review form is closed. dtResult is not stored in DS, so the
         ' posting lines exist only in that dialog.
+        If greska <> "" Then WarningMessage(greska)
         f.ShowDialog(Me)
+        f.Dispose()
 
     End Sub
 
