@@ -32,6 +32,7 @@ Public Class VirmaniDOS
         txtPort.Text = value
 
         Try
+            If key IsNot Nothing Then key.Close()
             key = Registry.CurrentUser.OpenSubKey("Software\lorneTra\LineWin", False)
             value = CStr(key.GetValue("VirmaniDOS_Header", "0"))
         Catch ex As Exception
@@ -43,6 +44,7 @@ Public Class VirmaniDOS
         seHeader.EditValue = CShort(value)
 
         Try
+            If key IsNot Nothing Then key.Close()
             key = Registry.CurrentUser.OpenSubKey("Software\lorneTra\LineWin", False)
             value = CStr(key.GetValue("VirmaniDOS_Footer", "2"))
         Catch ex As Exception
@@ -51,7 +53,7 @@ Public Class VirmaniDOS
 
         seFooter.EditValue = CShort(value)
 
-        ' Only the key from the last open is closed.
+        ' Close the key from the last open; earlier ones are closed before each reopen.
         If key IsNot Nothing Then
             key.Close()
         End If
