@@ -34,6 +34,10 @@ Public Class VirmaniDatumForm
 
     Private Sub Snimi()
         Dim s As String = ""
+        If deDatum.EditValue Is Nothing Then
+            deDatum.Focus()
+            Exit Sub
+        End If
         Dim cwsAlati As New LineWin.CloudAlati.CloudAlatiClient
         cwsAlati.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
         cwsAlati.ClientCredentials.UserName.Password = gAutoLoginPassword
@@ -51,6 +55,7 @@ Public Class VirmaniDatumForm
                 Exit Sub
             End If
         Catch ex As Exception
+            cwsAlati.Abort()
             System.Windows.Forms.Cursor.Current = Cursors.Default
             GlobalServiceMessage("VirmaniDatumForm-Snimi", ex.ToString)
             Exit Sub
