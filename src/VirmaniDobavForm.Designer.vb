@@ -264,7 +264,7 @@ Partial Class VirmaniDobavForm
         '
         'ceZbirno
         '
-        Me.ceZbirno.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.ceZbirno.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.ceZbirno.EnterMoveNextControl = True
         Me.ceZbirno.Location = New System.Drawing.Point(275, 449)
         Me.ceZbirno.Name = "ceZbirno"
