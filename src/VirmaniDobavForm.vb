@@ -5,6 +5,7 @@ Public Class VirmaniDobavForm
     Private selektiranO As GridCheckMarkSelection
     Private bDodaoSelect As Boolean = False
     Private cPartner As classPartneri
+    Private sUcitaniDobavljac As String = String.Empty
     Friend dtPrenos As DataTable
     Private _SetDobavljaciCallback As KnjizenjeDelegat
 
@@ -56,6 +57,7 @@ Public Class VirmaniDobavForm
         Dim sifra = EncryptString("'" & txtDobavljac.Text & "'", idSifra)
         sifra = idSifra & sifra
         GCRacuni.DataSource = clsZatvaranjeStavki.ZatvaranjeRacunaKupDob(Now, sifra, False, Not GetFirma.ZatvaranjeHronoloski, cePrikaziSve.Checked, False, 1, 0)
+        sUcitaniDobavljac = txtDobavljac.Text
 
         ' The checkmark selection is created on the first load only, so every refresh reuses one
         ' selection object. ClearSelection then drops ticks left over from the previous supplier's
@@ -116,7 +118,7 @@ Public Class VirmaniDobavForm
             For i As Integer = 0 To selektiranO.SelectedCount - 1
                 Dim dr As DataRow = DirectCast(selektiranO.GetSelectedRow(i), DataRowView).Row
                 Dim rowVirmani As DataRow = dtPrenos.NewRow
-                cPartner = New classPartneri(txtDobavljac.Text)
+                cPartner = New classPartneri(sUcitaniDobavljac)
 
                 ' This is a temporary id. It is replaced by the id Snimi returns.
                 rowVirmani("VI_VIRMANID") = NewInt()
@@ -147,6 +149,7 @@ Public Class VirmaniDobavForm
                 Dim id As Integer = 0
                 id = classVirmani.Snimi(True, rowVirmani)
                 If id = 0 Then
+                    cPartner.Dispose()
                     Exit Sub
                 Else
                     rowVirmani("VI_VIRMANID") = id
@@ -181,7 +184,7 @@ Public Class VirmaniDobavForm
 
             Dim drPrenos As DataRow = DirectCast(selektiranO.GetSelectedRow(0), DataRowView).Row
             Dim rowVirmani1 As DataRow = dtPrenos.NewRow
-            cPartner = New classPartneri(txtDobavljac.Text)
+            cPartner = New classPartneri(sUcitaniDobavljac)
 
             rowVirmani1("VI_VIRMANID") = NewInt()
             rowVirmani1("VI_UPLATIO") = GetFirma.FirmaIme & "," & GetFirma.Adresa & "," & GetFirma.Tel
@@ -209,6 +212,7 @@ Public Class VirmaniDobavForm
             Dim id As Integer = 0
             id = classVirmani.Snimi(True, rowVirmani1)
             If id = 0 Then
+                cPartner.Dispose()
                 Exit Sub
             Else
                 rowVirmani1("VI_VIRMANID") = id
@@ -250,6 +254,7 @@ Public Class VirmaniDobavForm
                     lbnDobavljac.Text = String.Empty
                 End If
                 dlg.Close()
+                dlg.Dispose()
 
             End If
             cPartner.Dispose()
