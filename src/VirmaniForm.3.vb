@@ -119,21 +119,21 @@ Partial Public Class VirmaniForm
 
                 LockBasicWindow(True)
 
-                txtVI_UPLATIO.Text = CStr(GView.GetRowCellValue(GView.FocusedRowHandle, colVI_UPLATIO))
-                txtVI_SVRHA.Text = CStr(GView.GetRowCellValue(GView.FocusedRowHandle, colVI_SVRHA))
-                txtVI_PRIM.Text = CStr(GView.GetRowCellValue(GView.FocusedRowHandle, colVI_PRIM))
-                txtVI_MJESTO.Text = CStr(GView.GetRowCellValue(GView.FocusedRowHandle, colVI_MJESTO))
+                txtVI_UPLATIO.Text = NullToPrazno(GView.GetRowCellValue(GView.FocusedRowHandle, colVI_UPLATIO))
+                txtVI_SVRHA.Text = NullToPrazno(GView.GetRowCellValue(GView.FocusedRowHandle, colVI_SVRHA))
+                txtVI_PRIM.Text = NullToPrazno(GView.GetRowCellValue(GView.FocusedRowHandle, colVI_PRIM))
+                txtVI_MJESTO.Text = NullToPrazno(GView.GetRowCellValue(GView.FocusedRowHandle, colVI_MJESTO))
                 txtVI_DATUM.EditValue = NullToDatumPrazan(GView.GetRowCellValue(GView.FocusedRowHandle, colVI_DATUM))
-                txtVI_RAC1.Text = CStr(GView.GetRowCellValue(GView.FocusedRowHandle, colVI_RAC1))
-                txtVI_RAC2.Text = CStr(GView.GetRowCellValue(GView.FocusedRowHandle, colVI_RAC2))
+                txtVI_RAC1.Text = NullToPrazno(GView.GetRowCellValue(GView.FocusedRowHandle, colVI_RAC1))
+                txtVI_RAC2.Text = NullToPrazno(GView.GetRowCellValue(GView.FocusedRowHandle, colVI_RAC2))
                 ceVI_KM.EditValue = GView.GetRowCellValue(GView.FocusedRowHandle, colVI_KM)
-                txtVI_HITNO.Text = CStr(GView.GetRowCellValue(GView.FocusedRowHandle, colVI_HITNO))
-                txtVI_BPO.Text = CStr(GView.GetRowCellValue(GView.FocusedRowHandle, colVI_BPO))
-                txtVI_VRSTAU.Text = CStr(GView.GetRowCellValue(GView.FocusedRowHandle, colVI_VRSTAU))
-                txtVI_VRSTAP.Text = CStr(GView.GetRowCellValue(GView.FocusedRowHandle, colVI_VRSTAP))
-                txtVI_OPCINA.Text = CStr(GView.GetRowCellValue(GView.FocusedRowHandle, colVI_OPCINA))
-                txtVI_BUORG.Text = CStr(GView.GetRowCellValue(GView.FocusedRowHandle, colVI_BUORG))
-                txtVI_PNB.Text = CStr(GView.GetRowCellValue(GView.FocusedRowHandle, colVI_PNB))
+                txtVI_HITNO.Text = NullToPrazno(GView.GetRowCellValue(GView.FocusedRowHandle, colVI_HITNO))
+                txtVI_BPO.Text = NullToPrazno(GView.GetRowCellValue(GView.FocusedRowHandle, colVI_BPO))
+                txtVI_VRSTAU.Text = NullToPrazno(GView.GetRowCellValue(GView.FocusedRowHandle, colVI_VRSTAU))
+                txtVI_VRSTAP.Text = NullToPrazno(GView.GetRowCellValue(GView.FocusedRowHandle, colVI_VRSTAP))
+                txtVI_OPCINA.Text = NullToPrazno(GView.GetRowCellValue(GView.FocusedRowHandle, colVI_OPCINA))
+                txtVI_BUORG.Text = NullToPrazno(GView.GetRowCellValue(GView.FocusedRowHandle, colVI_BUORG))
+                txtVI_PNB.Text = NullToPrazno(GView.GetRowCellValue(GView.FocusedRowHandle, colVI_PNB))
                 txtVI_OD.EditValue = NullToDatumPrazan(GView.GetRowCellValue(GView.FocusedRowHandle, colVI_OD))
                 txtVI_DO.EditValue = NullToDatumPrazan(GView.GetRowCellValue(GView.FocusedRowHandle, colVI_DO))
                 ' VI_TIPVIRMANA is used directly as the combo index, so stored types must match
@@ -316,6 +316,7 @@ Partial Public Class VirmaniForm
         Catch ex As Exception
             registryValue = "LPT1"
         End Try
+        If registryKey IsNot Nothing Then registryKey.Close()
         myPort = registryValue
 
 
@@ -325,6 +326,7 @@ Partial Public Class VirmaniForm
         Catch ex As Exception
             registryValue = "0"
         End Try
+        If registryKey IsNot Nothing Then registryKey.Close()
         ' The stored value must be numeric, because this conversion sits outside the Try and a
         ' non-numeric value throws here.
         HRH = CShort(registryValue)
@@ -369,7 +371,7 @@ Partial Public Class VirmaniForm
             End If
             ' The 12 spaces after the 30-character field put the first account at column 43 of the
             ' form.
-            tekst += tekst2.ToString.PadRight(30).ToUpper & "            " & SpejsirajRN(CStr(r.Item("VI_RAC1"))) & vbCrLf
+            tekst += tekst2.ToString.PadRight(30).ToUpper & "            " & SpejsirajRN(NullToPrazno(r.Item("VI_RAC1"))) & vbCrLf
 
             '14
             tekst2 = NullToPrazno(r.Item("VI_UPLATIO"))
@@ -386,7 +388,7 @@ Partial Public Class VirmaniForm
 
             tekst2 = NullToPrazno(r.Item("VI_SVRHA"))
             If tekst2.Length > 30 Then tekst2 = tekst2.Substring(0, 30)
-            tekst += tekst2.ToString.PadRight(30).ToUpper & "            " & SpejsirajRN(CStr(r.Item("VI_RAC2"))) & vbCrLf
+            tekst += tekst2.ToString.PadRight(30).ToUpper & "            " & SpejsirajRN(NullToPrazno(r.Item("VI_RAC2"))) & vbCrLf
 
             tekst2 = NullToPrazno(r.Item("VI_SVRHA"))
             If tekst2.Length > 30 Then
