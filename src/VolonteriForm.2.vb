@@ -316,6 +316,7 @@ Partial Public Class VolonteriForm
                 e.Cancel = True
             End If
             f.Close()
+            f.Dispose()
         End If
         k.Dispose()
     End Sub
@@ -346,6 +347,7 @@ Partial Public Class VolonteriForm
                 e.Cancel = True
             End If
             f.Close()
+            f.Dispose()
         End If
         k.Dispose()
     End Sub
@@ -376,6 +378,7 @@ Partial Public Class VolonteriForm
                 e.Cancel = True
             End If
             f.Close()
+            f.Dispose()
         End If
         k.Dispose()
     End Sub
