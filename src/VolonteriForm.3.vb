@@ -52,6 +52,7 @@ Partial Public Class VolonteriForm
                     e.Cancel = True
                 End If
                 SubModul.Close()
+                SubModul.Dispose()
             Else
                 lbnKontoTrNEZ.Text = Konto.NazivKonta
             End If
@@ -91,6 +92,7 @@ Partial Public Class VolonteriForm
                     e.Cancel = True
                 End If
                 SubModul.Close()
+                SubModul.Dispose()
             Else
                 lbnKontoObTO.Text = Konto.NazivKonta
             End If
@@ -129,6 +131,7 @@ Partial Public Class VolonteriForm
                     e.Cancel = True
                 End If
                 SubModul.Close()
+                SubModul.Dispose()
             Else
                 lbnKontoTrTO.Text = Konto.NazivKonta
             End If
@@ -167,6 +170,7 @@ Partial Public Class VolonteriForm
                     e.Cancel = True
                 End If
                 SubModul.Close()
+                SubModul.Dispose()
             Else
                 lbnKontoObPR.Text = Konto.NazivKonta
             End If
@@ -205,6 +209,7 @@ Partial Public Class VolonteriForm
                     e.Cancel = True
                 End If
                 SubModul.Close()
+                SubModul.Dispose()
             Else
                 lbnKontoTrPR.Text = Konto.NazivKonta
             End If
@@ -594,7 +599,6 @@ Partial Public Class VolonteriForm
 
         ID = classVOL.SnimiSta(StaID, zag, Radnik, ceOsnovica2.EditValue, ceNezStopa2.EditValue, ceNezIznos2.EditValue, cePIOIznos2.EditValue, ceTOIznos2.EditValue, cePRIznos2.EditValue)
 
-        ID = StaID
         Dim novired As DataRow
         If StaID = -1 Then
             novired = CType(GCSta.DataSource, DataTable).NewRow()
