@@ -25,6 +25,7 @@ Public Class VozilaHistorijaReport
                 Exit Sub
             End If
         Catch ex As Exception
+            _Cloud.Abort()
             txtTitle.Text = ex.ToString
             Exit Sub
         End Try
