@@ -34,6 +34,7 @@ Public Class VozilaRadniNalogReport
             dtReports = ws.Report_RadniNalog(gFirmaGUID, ZagID, Izdatnica_Nula_RN_MinusJedan_Prijemni, gLanguage, gServisiVozilaObjekatID, RegistracijaKm, Mjerenje, Relacija).Tables(0).Copy
             ws.Close()
         Catch ex As Exception
+            ws.Abort()
             txtTitle.Text = ex.ToString
             Exit Sub
         End Try
