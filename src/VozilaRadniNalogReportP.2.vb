@@ -28,12 +28,13 @@ Partial Public Class VozilaRadniNalogReportP
             ' belongs to that set. M1, month_amount and oldVrstaID are all sent as 0.
             dt = DataAdapter.Report_RadniNalog(modConstants.gFirmaGUID, ZagID, Izdatnica_Nula_RN_MinusJedan_Prijemni, modConstants.gLanguage, modConstants.gServisiVozilaObjekatID, M1, month_amount, oldVrstaID).Tables(0).Copy
 
-            ' The client is closed only on this path. The Catch exits without closing it.
+            ' The client is closed on this path. The Catch aborts it before exiting.
             DataAdapter.Close()
         Catch ex As Exception
             ' ex.ToString carries the exception type, message and stack trace, so the title can
             ' grow long. Exit Sub skips the rest, leaving the labels and the designer data set as
             ' they were.
+            DataAdapter.Abort()
             lblTitle.Text = ex.ToString
             Exit Sub
         End Try
@@ -46,7 +47,7 @@ Partial Public Class VozilaRadniNalogReportP
             ' i is zero-based and the slots are numbered from 1, so row 0 fills s1.
             Select Case i + 1
                 Case 1
-                    ' Only slot 1 swallows errors. A failure partway through leaves that slot
+                    ' Only slot 1 catches errors and shows them in the title. A failure partway through leaves that slot
                     ' partly filled and the loop goes on. In slots 2 to 20 the same error leaves
                     ' the constructor.
                     Try
@@ -57,7 +58,8 @@ Partial Public Class VozilaRadniNalogReportP
                         ' value fails the string conversion.
                         Me.s1Sifra.Text = dt.Rows(i).Item("SIFRA")
                         Me.s1Naziv.Text = NullToPrazno(dt.Rows(i).Item("NAZIV"))
-                    Catch
+                    Catch ex As Exception
+                        lblTitle.Text = ex.ToString
                     End Try
                 Case 2
                     Me.s2Kol.Text = FormatNumber(dt.Rows(i).Item("KOL"), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
