@@ -66,6 +66,7 @@ Partial Public Class VozilaRadniNalogReportT
             ' On failure the exception text goes into lblKorisnik and the constructor stops, so
             ' the report has no data or logo, and the detail band stays visible.
             lblKorisnik.Text = ex.ToString
+            Client.Abort()
             Return
         End Try
 
