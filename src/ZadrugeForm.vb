@@ -94,8 +94,8 @@ Public Class ZadrugeForm
 
     Private Sub PopulateComboBoxova()
         ' PopulateInicijalnoSviCombo runs on a thread-pool thread through BeginInvoke, so the
-        ' warehouse list loads without blocking Load. The callback is empty and nothing waits for
-        ' the result.
+        ' warehouse list loads without blocking Load. The callback collects the result and reports
+        ' a failure on the UI thread.
         Dim delegatTestComboBoxa As New ComboDelegat(AddressOf PopulateInicijalnoSviCombo)
         delegatTestComboBoxa.BeginInvoke(AddressOf HandleCallBackComboi, delegatTestComboBoxa)
     End Sub
@@ -103,6 +103,11 @@ Public Class ZadrugeForm
         PopulateLookupSkladista()
     End Sub
     Private Sub HandleCallBackComboi(ByVal rezult As IAsyncResult)
+        Try
+            DirectCast(rezult.AsyncState, ComboDelegat).EndInvoke(rezult)
+        Catch ex As Exception
+            If IsHandleCreated AndAlso Not IsDisposed Then Me.BeginInvoke(New Action(Sub() GlobalServiceMessage("ZadrugeForm-PopulateComboBoxova", ex.ToString)))
+        End Try
     End Sub
 
     Private Sub DisplayDataDelegatComboSkladista(ByVal myDT As DataTable)
@@ -147,6 +152,7 @@ Public Class ZadrugeForm
                     lbnKupac.Text = ""
                 End If
                 myPartneriForm.Close()
+                myPartneriForm.Dispose()
             End If
             cPartner.Dispose()
         Else
@@ -322,7 +328,7 @@ Public Class ZadrugeForm
                                     sErr)
             '****************************************** EXCEPTION ************************************************************************
             '*****************************************************************************************************************************
-            If Not String.IsNullOrWhiteSpace(sErr) Then WarningMessage(sErr) : Exit Sub
+            If Not String.IsNullOrWhiteSpace(sErr) Then WarningMessage(sErr) : SetHourGlass(False) : Exit Sub
             '********************************************************************
             ' NE DIRAJ U OVOJ RUTINI OVE POSLJEDNJE TRI ZAPOVIJESTI
             '********************************************************************
@@ -332,9 +338,11 @@ Public Class ZadrugeForm
             IsOKSnimljeno = True
         Catch ex As System.Net.WebException
             GlobalWebServiceMessage()
+            SetHourGlass(False)
             Exit Sub
         Catch ex As Exception
             GlobalServiceMessage("ZadrugeForm-Printaj_Snimi", ex.ToString)
+            SetHourGlass(False)
             Exit Sub
         Finally
             ' A WCF client that has faulted or was never closed is aborted, not closed, so the
@@ -527,10 +535,14 @@ Public Class ZadrugeForm
         If gYesNo <> 0 Then
             Dim selectedRowHandle As Integer
             selectedRowHandles = GVSta.GetSelectedRows()
+            Dim redovi As New List(Of DataRow)
             For Each rowHandle As Integer In selectedRowHandles
                 selectedRowHandle = CInt(rowHandle)
-                dtSta.Rows.Remove(GVSta.GetDataRow(selectedRowHandle))
+                redovi.Add(GVSta.GetDataRow(selectedRowHandle))
             Next rowHandle
+            For Each red As DataRow In redovi
+                dtSta.Rows.Remove(red)
+            Next
 
             GCSta.RefreshDataSource()
 
