@@ -201,6 +201,14 @@ Public Class ZavisniTroskoviForm
             lblIznos.Text = LR(709, -1)
         End If
 
+        ' The restored layout shows the VAT row again and Resursi resets lblFaktura, so the
+        ' unbilled-goods adjustments are applied after every restore.
+        If isNefakturisanaRoba Then
+            lblPDV.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
+            EmptySpacePDV.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
+            lblFaktura.Text = LR(444, -1)
+        End If
+
     End Sub
     ''' <summary>
     ''' All captions come from LR resource ids. This runs at load and after every layout restore.
@@ -536,6 +544,7 @@ Public Class ZavisniTroskoviForm
                     e.Cancel = True
                 End If
                 vKontniPlanForm.Close()
+                vKontniPlanForm.Dispose()
             End If
             cKonto.Dispose()
         Else
@@ -577,6 +586,7 @@ Public Class ZavisniTroskoviForm
                     e.Cancel = True
                 End If
                 vKontniPlanForm.Close()
+                vKontniPlanForm.Dispose()
             End If
             cKonto.Dispose()
         Else
@@ -615,6 +625,7 @@ Public Class ZavisniTroskoviForm
             If vPartneriForm.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                 ' The picker wrote the chosen code into txtDobavljac through PartnerPuniCallBack,
                 ' so the partner is loaded again from that code.
+                cPartner.Dispose()
                 cPartner = New classPartneri(txtDobavljac.Text)
             Else
                 ctl.Text = String.Empty
@@ -622,6 +633,7 @@ Public Class ZavisniTroskoviForm
                 ret = False
             End If
             vPartneriForm.Close()
+            vPartneriForm.Dispose()
         End If
         'Dodaje defaultna konta u kalkulaciju
         If ret = True Then
@@ -654,7 +666,7 @@ Public Class ZavisniTroskoviForm
                 WarningMessage(LR(1445, -1))
                 ret = False
             Else
-                txtKontoPar_Validating(txtKontoPar, Nothing)
+                txtKontoPar_Validating(txtKontoPar, New System.ComponentModel.CancelEventArgs())
             End If
             ' The VAT account is proposed only when empty. Customs costs always get the
             ' non-domestic proposal, regardless of the supplier's country.
@@ -669,7 +681,7 @@ Public Class ZavisniTroskoviForm
                 Else
                     txtKontoPDV.Text = classSklad.PrijedlogKontaPretporeza(SKLADISTE, isDomaci)
                 End If
-                txtKontoPDV_Validating(txtKontoPDV, Nothing)
+                txtKontoPDV_Validating(txtKontoPDV, New System.ComponentModel.CancelEventArgs())
             End If
         End If
         cPartner.Dispose()
@@ -695,10 +707,10 @@ Public Class ZavisniTroskoviForm
         If String.IsNullOrWhiteSpace(txtKontoPar.Text) Then
             WarningMessage(LR(1445, -1))
         Else
-            txtKontoPar_Validating(txtKontoPar, Nothing)
+            txtKontoPar_Validating(txtKontoPar, New System.ComponentModel.CancelEventArgs())
         End If
         txtKontoPDV.Text = classSklad.PrijedlogKontaPretporeza(SKLADISTE, isDomaci)
-        txtKontoPDV_Validating(txtKontoPDV, Nothing)
+        txtKontoPDV_Validating(txtKontoPDV, New System.ComponentModel.CancelEventArgs())
     End Sub
     ''' <summary>
     ''' An unrecognized trenutniDelegatKonta value is ignored.
@@ -761,6 +773,7 @@ Public Class ZavisniTroskoviForm
                 retval = False
             End If
             vKontniPlanForm.Close()
+            vKontniPlanForm.Dispose()
         End If
         cKonto.Dispose()
         Return retval
@@ -823,7 +836,7 @@ Public Class ZavisniTroskoviForm
         PopulateLookupZavisniTroskovi()
     End Sub
     ''' <summary>
-    ''' A newly chosen customs cost starts with the direct-payment layout.
+    ''' A newly chosen customs cost gets the layout of the currently selected payer option.
     ''' </summary>
     Private Sub LookUpZavisniTrosak_EditValueChanged(sender As Object, e As EventArgs) Handles LookUpZavisniTrosak.EditValueChanged
         If isLoading Then Exit Sub
@@ -832,7 +845,7 @@ Public Class ZavisniTroskoviForm
             PodesiLayoutZavisnih(1, 0)
         Else
             If CType(value, Int16) = 4 Then
-                PodesiLayoutZavisnih(4, 0)
+                PodesiLayoutZavisnih(4, CShort(rgSpediterPlaca.SelectedIndex))
             Else
                 PodesiLayoutZavisnih(1, 0)
             End If
@@ -877,6 +890,7 @@ Public Class ZavisniTroskoviForm
                     e.Cancel = True
                 End If
                 vKontniPlanForm.Close()
+                vKontniPlanForm.Dispose()
             End If
             cKonto.Dispose()
         Else
@@ -905,6 +919,7 @@ Public Class ZavisniTroskoviForm
                     e.Cancel = True
                 End If
                 vKontniPlanForm.Close()
+                vKontniPlanForm.Dispose()
             End If
             cKonto.Dispose()
         Else
@@ -933,6 +948,7 @@ Public Class ZavisniTroskoviForm
                     e.Cancel = True
                 End If
                 vKontniPlanForm.Close()
+                vKontniPlanForm.Dispose()
             End If
             cKonto.Dispose()
         Else
