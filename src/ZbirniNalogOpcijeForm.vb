@@ -33,9 +33,11 @@ Public Class ZbirniNalogOpcijeForm
             mDs = CloudGKWS.PopulateGridKontaPoNalogu(gFirmaGUID, VN, NALOG, DATNALOG)
             CloudGKWS.Close()
         Catch webEx As Net.WebException
+            CloudGKWS.Abort()
             GlobalWebServiceMessage()
             Exit Sub
         Catch ex As Exception
+            CloudGKWS.Abort()
             GlobalServiceMessage("classGKDnevni-PopulateGrid", ex.ToString)
             Exit Sub
         End Try
