@@ -119,7 +119,15 @@ Public Class classArtikalBarkodovi
     ''' </summary>
     Private Shared Sub BrisiSveBarkodoveCallback(ByVal rezult As IAsyncResult)
         Dim myService As CloudArtikli.CloudArtikliClient = CType(rezult.AsyncState, CloudArtikli.CloudArtikliClient)
-        Dim MyRetVal As String = myService.EndBrisi_Barkod_SviZaArtikal(rezult)
+        Dim MyRetVal As String
+        Try
+            MyRetVal = myService.EndBrisi_Barkod_SviZaArtikal(rezult)
+            myService.Close()
+        Catch ex As Exception
+            myService.Abort()
+            modPomocneFunkcije.GlobalServiceMessage("classArtikalBarkodovi-BrisiSveBarkodoveCallback", ex.ToString)
+            Return
+        End Try
 
         If Not String.IsNullOrWhiteSpace(MyRetVal) Then
             If IsNumeric(MyRetVal) Then
@@ -153,7 +161,15 @@ Public Class classArtikalBarkodovi
     Private Sub BrisiCallBack(ByVal resault As IAsyncResult)
         Dim myService As CloudArtikli.CloudArtikliClient = CType(resault.AsyncState, CloudArtikli.CloudArtikliClient)
 
-        Dim MyRetVal As String = myService.EndBrisi_BarKod(resault)
+        Dim MyRetVal As String
+        Try
+            MyRetVal = myService.EndBrisi_BarKod(resault)
+            myService.Close()
+        Catch ex As Exception
+            myService.Abort()
+            modPomocneFunkcije.GlobalServiceMessage("classArtikalBarkodovi-BrisiCallBack", ex.ToString)
+            Return
+        End Try
 
         If Not String.IsNullOrWhiteSpace(MyRetVal) Then
             If IsNumeric(MyRetVal) Then
@@ -197,8 +213,10 @@ Public Class classArtikalBarkodovi
                     'baci prikaz greške
                     Dim Odgovor() As String = MyRetVal.Split("|")
 
-                    If Odgovor.GetLength(0) > 0 Then
+                    If Odgovor.GetLength(0) > 1 Then
                         ErrorMessage(LR(173, -1) & " (" & Odgovor(1).ToString & ")")
+                    Else
+                        ErrorMessage(LR(173, -1) & " (" & MyRetVal & ")")
                     End If
                 End If
             End If
@@ -232,7 +250,15 @@ Public Class classArtikalBarkodovi
     ''' </summary>
     Private Sub SnimiCallBack(ByVal resault As IAsyncResult)
         Dim myService As CloudArtikli.CloudArtikliClient = CType(resault.AsyncState, CloudArtikli.CloudArtikliClient)
-        Dim MyRetVal As String = myService.EndSnimi_BarKod(resault)
+        Dim MyRetVal As String
+        Try
+            MyRetVal = myService.EndSnimi_BarKod(resault)
+            myService.Close()
+        Catch ex As Exception
+            myService.Abort()
+            modPomocneFunkcije.GlobalServiceMessage("classArtikalBarkodovi-SnimiCallBack", ex.ToString)
+            Return
+        End Try
         If Not String.IsNullOrWhiteSpace(MyRetVal) Then
 
             If MyRetVal.StartsWith("ERROR") Then
@@ -241,8 +267,10 @@ Public Class classArtikalBarkodovi
                 'baci prikaz greške
                 Dim Odgovor() As String = MyRetVal.Split("|")
 
-                If Odgovor.GetLength(0) > 0 Then
+                If Odgovor.GetLength(0) > 1 Then
                     ErrorMessage(LR(173, -1) & " (" & Odgovor(1).ToString & ")")
+                Else
+                    ErrorMessage(LR(173, -1) & " (" & MyRetVal & ")")
                 End If
             End If
         End If
