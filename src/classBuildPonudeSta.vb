@@ -178,8 +178,10 @@ Public Class classBuildPonudeSta
             client.Close()
             If Not String.IsNullOrWhiteSpace(errMsg) Then WarningMessage(errMsg)
         Catch webex As Net.WebException
+            client.Abort()
             GlobalServiceMessage("classBuildPonude-PopulateGridSta", webex.Message)
         Catch ex As Exception
+            client.Abort()
             WarningMessage(errMsg & " " & ex.Message)
         End Try
         Return ds
