@@ -119,6 +119,8 @@ Public Class classBuildPonudeStaNorme
             GlobalServiceMessage("classBuildPonude-LoadStavkaNorma", webex.ToString)
         Catch ex As Exception
             WarningMessage(errMsg & " " & ex.ToString)
+        Finally
+            If client.State <> System.ServiceModel.CommunicationState.Closed Then client.Abort()
         End Try
     End Sub
 
