@@ -502,7 +502,7 @@ Partial Class RMPrijenosnicaBarKodReport
         Me.PageHeader.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.lblBarkodP, Me.lblNazivP, Me.XrLabel9, Me.lblRBRP, Me.lblKolicinaP, Me.lblMPCP, Me.lblPorezP})
         Me.PageHeader.HeightF = 67.36123!
         Me.PageHeader.Name = "PageHeader"
-        Me.PageHeader.PrintOn = DevExpress.XtraReports.UI.PrintOnPages.NotWithReportFooter
+        Me.PageHeader.PrintOn = DevExpress.XtraReports.UI.PrintOnPages.NotWithReportHeader
         '
         'lblBarkodP
         '
