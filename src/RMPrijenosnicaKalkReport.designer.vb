@@ -777,7 +777,7 @@ Partial Class RMPrijenosnicaKalkReport
         Me.PageHeader.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.lblZavTRP, Me.lblVPCP, Me.lblSifraP, Me.lblNazivP, Me.lblKataloskiP, Me.XrLabel9, Me.lblRBRP, Me.lblKolicinaP, Me.lblMPCP, Me.lblPorezP, Me.lblMarzaP, Me.lblNCP})
         Me.PageHeader.HeightF = 67.36117!
         Me.PageHeader.Name = "PageHeader"
-        Me.PageHeader.PrintOn = DevExpress.XtraReports.UI.PrintOnPages.NotWithReportFooter
+        Me.PageHeader.PrintOn = DevExpress.XtraReports.UI.PrintOnPages.NotWithReportHeader
         '
         'lblZavTRP
         '
