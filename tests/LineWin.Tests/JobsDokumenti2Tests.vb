@@ -531,4 +531,53 @@ Public Class JobsDokumenti2Tests
         End Using
     End Sub
 
+    ' The delivery note (RMOtpremnica) of a document without lines (a customer order of K1 saved with its header only):
+    ' the report is made, with no lines.
+    <Fact>
+    Public Sub DeliveryNoteOfADocumentWithoutLinesIsMade()
+        Sifre()
+        Dim id As Integer
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim nar = Kupaca(f, f.rpVP, f.btnVPNarudzbeKupaca)
+            Klik(nar.btnNovoZaglavlje)
+            Unesi(nar.txtKupac, "K1")
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(nar.btnSnimiZag)))
+            Assert.True(SacekajDok(Function() nar.GVZag.RowCount = 1 AndAlso CInt(nar.GVZag.GetFocusedRowCellValue(nar.colRMZ_ID)) > 0))
+            id = CInt(nar.GVZag.GetFocusedRowCellValue(nar.colRMZ_ID))
+            ZatvoriPoruke(Sub() nar.Close())
+        End Using
+        Dim rpt As New RMOtpremnica("", id)
+        Assert.Equal(0, CType(rpt.DataSource, DataSet).Tables("Garancija").Rows.Count)
+    End Sub
+
+    ' An invoice's delivery note with purchase prices (the print window's invoice variant, RMOtpremnica with Custa): each
+    ' line's value column is its quantity times its purchase price, and its name gets no packaging suffix.
+    <Fact>
+    Public Sub InvoicesDeliveryNoteWithPurchasePricesShowsTheLinesValues()
+        Sifre()
+        Narudzba()
+        Dim id As Integer
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim nar = Kupaca(f, f.rpVP, f.btnVPNarudzbeKupaca)
+            Assert.True(SacekajDok(Function() nar.GVZag.RowCount = 1 AndAlso nar.GVSta.RowCount = 2))
+            Assert.Equal(0, ZatvoriPoruke(Sub() KlikStavke(nar.btnServisFaktura)))
+            ZatvoriPoruke(Sub() nar.Close())
+            Dim fak = Otvori(Of FaktureForm)(f, f.rpVP, f.btnVPFakture)
+            h = fak.Handle
+            Ucitana(fak)
+            Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1 AndAlso fak.GVSta.RowCount = 2))
+            id = CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID))
+            ZatvoriPoruke(Sub() fak.Close())
+        End Using
+        Dim rpt As New RMOtpremnica("", id, Custa:=True)
+        Dim t = CType(rpt.DataSource, DataSet).Tables("Garancija")
+        Assert.Equal(2, t.Rows.Count)
+        For Each r As DataRow In t.Rows
+            Assert.DoesNotContain("pk:", CStr(r("ST3")))
+            Assert.Equal(CDec(r("BR1")) * CDec(r("NC")), CDec(r("BR2")))
+        Next
+    End Sub
+
 End Class
