@@ -385,4 +385,49 @@ Public Class JobsIspisTests
         Assert.Equal(2, New RMLabeleReport3x13(0, 1, "", True, True, dt, 1S).RmIzvjestaji1.Tables("RobnoTablica").Rows.Count)
     End Sub
 
+    ''' <summary>A seed of one document (RMZ_ID 1, warehouse 1) of 120 lines of A1 (JobsAlatiTests.Sifre's Mlijeko), one each.</summary>
+    Private Shared Function DokumentOd120Stavki() As String
+        Dim folder = JobsAlatiTests.Podaci()
+        Dim robno As New DataSet("Robno")
+        robno.Tables.Add(ScreensCServer.T("tblRMZag", {"RMZ_ID", "RMZ_VD", "RMZ_SKLADISTE", "RMZ_DOK", "RMZ_DATDOK", "RMZ_DATDOKPRATECI"}, {1, 11, 1, "D-1", Today, Today}))
+        robno.Tables.Add(ScreensCServer.T("tblRMSta", {"RMS_ID", "RMZ_ID", "RMS_SIFRA", "RMS_UNESENIBARKOD", "RMS_ULAZ", "RMS_IZLAZ", "RMS_NC"},
+                                          Enumerable.Range(1, 120).Select(Function(i) New Object() {i, 1, "A1", "", 1D, 1D, 1D}).ToArray()))
+        robno.WriteXml(Path.Combine(folder, "Robno.xml"), XmlWriteMode.WriteSchema)
+        Return folder
+    End Function
+
+    ' A transfer of 120 lines printed as its list (RMPrijenosniceReport) and as its calculation (RMPrijenosnicaKalkReport)
+    ' runs over pages: the column captions print once on each page, the report header's on the first and the page
+    ' header's on each of the others, the last one too.
+    <Fact>
+    Public Sub TransfersColumnCaptionsPrintOnceOnEachPage()
+        Pokreni(DokumentOd120Stavki())
+        JobsAlatiTests.Sifre()
+        Dim svi = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance
+        Dim provjeri = Sub(r As DevExpress.XtraReports.UI.XtraReport, naslovi As String())
+                           r.CreateDocument()
+                           Assert.True(r.Pages.Count > 1)
+                           For Each s In r.Pages
+                               Dim tekstovi = CType(s.GetType().GetField("Items", svi).GetValue(s), IEnumerable).Cast(Of Object)().Select(Function(i) CStr(i.GetType().GetField("Text", svi).GetValue(i)))
+                               Assert.Equal(1, tekstovi.Count(Function(t) naslovi.Contains(t)))
+                           Next
+                       End Sub
+        Dim lista As New RMPrijenosniceReport(1, 0, "dbo.tblRMSta.RMS_ID ASC", 0S)
+        provjeri(lista, {lista.lblSifra.Text, lista.lblSifraP.Text})
+        Dim kalkulacija As New RMPrijenosnicaKalkReport(1, 0, "dbo.tblRMSta.RMS_ID ASC", 0, 0, False, 0)
+        provjeri(kalkulacija, {kalkulacija.lblSifra.Text, kalkulacija.lblSifraP.Text})
+    End Sub
+
+    ' A receipt list (RMPrijemniListReport) of 120 lines runs over pages: its lines are numbered 1 to 120, on from one
+    ' page to the next.
+    <Fact>
+    Public Sub ReceiptListNumbersItsLinesAcrossPages()
+        Pokreni(DokumentOd120Stavki())
+        JobsAlatiTests.Sifre()
+        Dim r As New RMPrijemniListReport(1, "Prijemni list", 0S, "dbo.tblRMSta.RMS_ID ASC", VrsteDokumenata.VeleprodajneKalkulacije)
+        r.CreateDocument()
+        Assert.True(r.Pages.Count > 1)
+        Assert.Equal(Enumerable.Range(1, 120).Select(Function(i) CStr(i)).ToArray(), Redovi(r.Pages).Where(Function(x) x.Any(Function(c) c.StartsWith("Mlijeko"))).Select(Function(x) x(0)).ToArray())
+    End Sub
+
 End Class
