@@ -382,6 +382,7 @@ Public Class RMProdajaArtiklaForm
                 e.Cancel = True
             End If
             newFrm.Close()
+            newFrm.Dispose()
         End If
         cPartner.Dispose()
     End Sub
@@ -406,7 +407,16 @@ Public Class RMProdajaArtiklaForm
         ' The query runs on a background thread and returns through OsvjeziCallBack, which turns
         ' the hourglass off again. Each click starts a new thread, and the field keeps only the
         ' latest one.
-        populateThread = New Threading.Thread(Sub() myServisI.ProdajaArtiklaAsync(txtSifra.Text, txtKataloski.Text, txtNaziv.Text, myGrupa, rgKnjizeno.EditValue, rgVrstaDok.EditValue, ceSamoValidniPredracuni.Checked, txtPartner.Text, Not cePrimalac.Checked, txtZamjenski.Text))
+        Dim mySifra As String = txtSifra.Text
+        Dim myKataloski As String = txtKataloski.Text
+        Dim myNaziv As String = txtNaziv.Text
+        Dim myKnjizeno As Object = rgKnjizeno.EditValue
+        Dim myVrstaDok As Object = rgVrstaDok.EditValue
+        Dim mySamoValidni As Boolean = ceSamoValidniPredracuni.Checked
+        Dim myPartner As String = txtPartner.Text
+        Dim myKupac As Boolean = Not cePrimalac.Checked
+        Dim myZamjenski As String = txtZamjenski.Text
+        populateThread = New Threading.Thread(Sub() myServisI.ProdajaArtiklaAsync(mySifra, myKataloski, myNaziv, myGrupa, myKnjizeno, myVrstaDok, mySamoValidni, myPartner, myKupac, myZamjenski))
         populateThread.IsBackground = True
         populateThread.Name = "Populate"
         populateThread.Start()
