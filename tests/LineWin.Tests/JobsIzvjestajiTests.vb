@@ -270,4 +270,21 @@ Public Class JobsIzvjestajiTests
         End Using
     End Sub
 
+    ' The shifts' turnover print (btnMPPrometSmjene, RMPrometSmjeneReport) over the till receipt (NaKasi): its subtitle names
+    ' the store chosen as the screen passes it ("2 - " and its name), not its number alone.
+    <Fact>
+    Public Sub ShiftTurnoverPrintNamesTheStore()
+        NaKasi(Sub(f)
+                   Dim p = Otvori(Of PrometSmjeneUpitna)(f, f.rpMP, f.btnMPPrometSmjene)
+                   JobsInventureTests.Ucitana(p)
+                   Dim naziv = CStr(p.GView.GetRowCellValue(0, p.colSKL_NAZIV))
+                   p.cePoDatumu.Checked = True
+                   p.deOdDatuma.EditValue = New Date(Today.Year, Today.Month, 1)
+                   p.deDodatuma.EditValue = Today
+                   Dim tekst = JobsBezMenija2Tests.TekstPregleda(Sub() Klik(p.btnPrintaj))
+                   Assert.Contains(modPomocneFunkcije.LR(1041, -1) & ": 2 - " & naziv, tekst)
+                   ZatvoriPoruke(Sub() p.Close())
+               End Sub)
+    End Sub
+
 End Class
