@@ -984,9 +984,16 @@ Public Class VauceriForm
         ' save failed.
         cVauceri = New classVauceri(Me, 0, Me.Name)
         ' The lambda body runs on the background thread, so isNew, ZagID and the editor values are
-        ' read when the thread executes it, not when the thread is created. SnimiStavku copies the
-        ' serial number into a local for the same reason.
-        SnimiThread = New Thread(Sub() cVauceri.SnimiZaglavlje(isNew, ZagID, txtNaziv.Text, txtIzdavac.Text, deVrijediOd.EditValue, deVrijediDo.EditValue, ceVrijednost.EditValue, cboTip.SelectedIndex, skladista))
+        ' copied into locals here, on the UI thread, before the thread is created.
+        Dim myNovi As Boolean = isNew
+        Dim myZagID As Integer = ZagID
+        Dim myNaziv As String = txtNaziv.Text
+        Dim myIzdavac As String = txtIzdavac.Text
+        Dim myVrijediOd As Object = deVrijediOd.EditValue
+        Dim myVrijediDo As Object = deVrijediDo.EditValue
+        Dim myVrijednost As Object = ceVrijednost.EditValue
+        Dim myTip As Integer = cboTip.SelectedIndex
+        SnimiThread = New Thread(Sub() cVauceri.SnimiZaglavlje(myNovi, myZagID, myNaziv, myIzdavac, myVrijediOd, myVrijediDo, myVrijednost, myTip, skladista))
         SnimiThread.Name = "SnimiZag"
         SnimiThread.IsBackground = True
         SnimiThread.Start()
@@ -1064,7 +1071,11 @@ Public Class VauceriForm
         drSta.Item("VS_KOLICINA") = ceKolicina.EditValue
         serijskiBroj = txtSerBr.Text
         cVauceri = New classVauceri(Me, 1, Me.Name)
-        SnimiThread = New Thread(Sub() cVauceri.SnimiStavku(isNew, StaID, ZagID, serijskiBroj, ceKolicina.EditValue))
+        Dim myNovi As Boolean = isNew
+        Dim myStaID As Integer = StaID
+        Dim myZagID As Integer = ZagID
+        Dim myKolicina As Object = ceKolicina.EditValue
+        SnimiThread = New Thread(Sub() cVauceri.SnimiStavku(myNovi, myStaID, myZagID, serijskiBroj, myKolicina))
         SnimiThread.Name = "SnimiSta"
         SnimiThread.IsBackground = True
         SnimiThread.Start()
