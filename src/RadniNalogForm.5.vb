@@ -178,6 +178,7 @@ Partial Public Class RadniNalogForm
             lokalGod = cboGodina.EditValue
         End If
 
+        isLoading = True
         clAsync = New classRMAsync(Me, Me.Name, "Zag")
         populateThread = New System.Threading.Thread(New System.Threading.ThreadStart(Sub() clAsync.PopulateGridZagRNKlasa(_Konto, 95, lokalOstalo, lokalGod, lokalENova)))
         ' A background thread does not keep the process alive if the form closes mid-load.
@@ -310,10 +311,12 @@ Partial Public Class RadniNalogForm
         PopulateLookupSkladistaNa()
     End Sub
 
-    ''' <summary>
-    ''' Left empty; it only satisfies the AsyncCallback signature.
-    ''' </summary>
     Private Sub HandleCallBackComboi(ByVal rezult As IAsyncResult)
+        Try
+            DirectCast(rezult.AsyncState, ComboDelegat).EndInvoke(rezult)
+        Catch ex As Exception
+            If Not IsDisposed AndAlso IsHandleCreated Then Me.BeginInvoke(New Action(Sub() GlobalServiceMessage("RadniNalogForm-PopulateInicijalnoSviCombo", ex.ToString)))
+        End Try
     End Sub
 
     Private Sub DisplayDataDelegatComboSkladista(myDT As DataTable)
