@@ -88,7 +88,7 @@ Partial Public Class RadniNalogForm
         Dim pIme As String = ""
         ' pIme stays empty when the header has no partner, so the report gets no "code - name"
         ' line.
-        If String.IsNullOrEmpty(GVZag.GetFocusedRowCellValue(colRMZ_PARTNER)) = False Then
+        If String.IsNullOrEmpty(Convert.ToString(GVZag.GetFocusedRowCellValue(colRMZ_PARTNER))) = False Then
             pIme = GVZag.GetFocusedRowCellValue(colRMZ_PARTNER) & " - " & GVZag.GetFocusedRowCellValue(colPARTNERNAZIV)
         End If
         Select Case Vrsta
