@@ -246,4 +246,21 @@ Public Class JobsIzvjestaji2Tests
         End Using
     End Sub
 
+    ' The posting orders of the VP page, the invoice of K1 posted today: the year before picked in the year box (no order
+    ' posted in it) lists no kind and no order.
+    <Fact>
+    Public Sub PostingOrdersOfAYearWithNoOrdersListNone()
+        Using f As New MainForm
+            Dim h = f.Handle
+            JobsKnjizenjeTests.ProknjizenaVPFaktura(f)
+            Dim n = JobsKnjizenjeTests.Pokreni(Of RMUpitnaNaloziForm)(f, f.rpVP, f.btnVPNaloziKnjizenja)
+            Assert.True(SacekajDok(Function() n.GView.RowCount = 1 AndAlso n.gViewNalozi.RowCount = 1))
+            n.cboGodine.Properties.Items.Add(CStr(Today.Year - 1))
+            n.cboGodine.SelectedIndex = n.cboGodine.Properties.Items.Count - 1
+            Assert.Equal(0, n.GView.RowCount)
+            Assert.Equal(0, n.gViewNalozi.RowCount)
+            ZatvoriPoruke(Sub() n.Close())
+        End Using
+    End Sub
+
 End Class
