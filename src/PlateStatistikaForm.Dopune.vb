@@ -50,9 +50,17 @@ Partial Public Class PlateStatistikaForm
         Dim ms As New IO.MemoryStream
         Pivoti()(Tab).SaveLayoutToStream(ms)
         If Pozovi(Prijavi(New CloudCommonClient, "CloudCommon"), Function(cs)
-                                                                     cs.Statistika_Snimi(gFirmaGUID, staId, naziv, 0, CShort(Tab + 1), ms.ToArray())
+                                                                     staId = cs.Statistika_Snimi(gFirmaGUID, staId, naziv, 0, CShort(Tab + 1), ms.ToArray())
                                                                      Return ""
-                                                                 End Function, "PlateStatistikaForm-Snimi") Then OKMessage("Snimljeno!")
+                                                                 End Function, "PlateStatistikaForm-Snimi") Then
+            OKMessage("Snimljeno!")
+            ' A new definition is listed and chosen, so saving again keeps it under its id.
+            Dim lista = TryCast(lookup.Properties.DataSource, DataView)
+            If lista IsNot Nothing AndAlso lista.Table.Select("STA_ID = " & staId).Length = 0 Then
+                Dim red = lista.Table.NewRow() : red("STA_ID") = staId : red("STA_NAZIV") = naziv : lista.Table.Rows.Add(red)
+            End If
+            lookup.EditValue = staId
+        End If
     End Sub
 
     ''' <summary>Puts the chosen saved definition's layout on the tab's pivot.</summary>
@@ -81,7 +89,17 @@ Partial Public Class PlateStatistikaForm
         End If
         ShowYesNo("Da li želite obrisati odabranu definiciju izvještaja?", "", "lorneTra EDI", False)
         If gYesNo = 0 Then Exit Sub
-        If Pozovi(Prijavi(New CloudCommonClient, "CloudCommon"), Function(cs) cs.Statistika_BrisiDefiniciju(gFirmaGUID, CInt(lookup.EditValue)), "PlateStatistikaForm-BrisiDefiniciju") Then OKMessage("Obrisano!")
+        If Pozovi(Prijavi(New CloudCommonClient, "CloudCommon"), Function(cs) cs.Statistika_BrisiDefiniciju(gFirmaGUID, CInt(lookup.EditValue)), "PlateStatistikaForm-BrisiDefiniciju") Then
+            OKMessage("Obrisano!")
+            ' The deleted definition leaves the list.
+            Dim lista = TryCast(lookup.Properties.DataSource, DataView)
+            If lista IsNot Nothing Then
+                For Each red In lista.Table.Select("STA_ID = " & CInt(lookup.EditValue))
+                    red.Delete()
+                Next
+            End If
+            lookup.EditValue = 0
+        End If
     End Sub
 
     ''' <summary>The tab's pivot as a CSV file (";" separated, raw values, UTF-8).</summary>
