@@ -117,4 +117,31 @@ Public Class JobsListeRM4Tests
         End Using
     End Sub
 
+    ' A user whose right on work orders is Izmjena (3, modify: the level whose change of a header or line the screen lets
+    ' through) has a saved order's change-header and change-line commands enabled, and its header opens for change with
+    ' no warning. The user's right is put back.
+    <Fact>
+    Public Sub WorkOrderOfAUserWithTheModifyRightCanBeChanged()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim prava = GetUser.UserRights(gFirmaGUID)
+            Dim staro = prava.RadniNalozi
+            prava.RadniNalozi = PravaPristupa.Izmjena
+            Try
+                Dim r = Otvori(Of RadniNalogForm)(f, f.rpPRO, f.btnPRORadniNalozi)
+                JobsInventureTests.Ucitana(r)
+                Assert.True(JobsProizvodnjaTests.Ucitan(r))
+                Nalog(r, "1")
+                Stavke(r, New Object() {"A2", 3D})
+                Assert.True(SacekajDok(Function() r.btnIzmjeniZaglavlje.Enabled AndAlso r.btnIzmjeniStavku.Enabled))
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(r.btnIzmjeniZaglavlje)))
+                Assert.True(SacekajDok(Function() r.GVArtikli.RowCount = 1))
+                ZatvoriPoruke(Sub() Klik(r.btnOtkaziZag))
+                ZatvoriPoruke(Sub() r.Close())
+            Finally
+                prava.RadniNalozi = staro
+            End Try
+        End Using
+    End Sub
+
 End Class
