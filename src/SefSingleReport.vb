@@ -29,9 +29,11 @@ Public Class SefSingleReport
             End If
         Catch exw As System.Net.WebException
             GlobalServiceMessage("exw:RatesForm-PopulateGridRates", exw.ToString)
+            bl.Abort()
             Exit Sub
         Catch ex As Exception
             WarningMessage("ex:" & ex.ToString)
+            bl.Abort()
             Exit Sub
         End Try
 
