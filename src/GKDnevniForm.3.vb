@@ -394,6 +394,14 @@ Partial Public Class GKDnevniForm
     ''' Merge appends the loaded years to the table already bound to cboGodina.
     ''' </summary>
     Private Sub DisplayDataGodine(ByVal myDT As DataTable)
+        ' A form whose window is gone (closed before the years came) takes them here, as before.
+        If Me.InvokeRequired AndAlso Me.IsHandleCreated Then
+            Try
+                Me.BeginInvoke(New PravilaIzvodaDelegat(AddressOf DisplayDataGodine), myDT)
+                Return
+            Catch ex As InvalidOperationException
+            End Try
+        End If
         xDTGodine.Merge(myDT)
     End Sub
 
