@@ -393,4 +393,33 @@ Public Class JobsHotelSVTests
         End Using
     End Sub
 
+    ' A make renamed so that it sorts after another stays the focused make after the save, so the type made next is kept
+    ' under it (not under the make that took its place in the list).
+    <Fact>
+    Public Sub SVMarkeVozilaKeepsTheEditedMakeFocusedForItsNewType()
+        Using f = Glavna()
+            Dim m = Otvori(Of SVMarkeVozila)(f, f.rpSERVISI, f.btnSV_Marke)
+            For Each naziv In {"Audi", "Fiat"}
+                Klik(m.btnNoviMarka)
+                m.txtNaziv.Text = naziv
+                Klik(m.btnNoviModel)
+            Next
+            m.GVMarke.FocusedRowHandle = Redovi(m.GVMarke).FindIndex(Function(r) CStr(r("MV_NAZIV")) = "Audi")
+            Klik(m.btnIzmjeniMarka)
+            m.txtNaziv.Text = "Zastava"
+            Klik(m.btnNoviModel)
+            Assert.Equal("Zastava", CStr(m.GVMarke.GetFocusedRowCellValue(m.colMV_NAZIV)))
+            Klik(m.btnNoviTip)
+            m.txtNaziv.Text = "Yugo"
+            Klik(m.btnNoviModel)
+            m.Close()
+            m = Otvori(Of SVMarkeVozila)(f, f.rpSERVISI, f.btnSV_Marke)
+            m.GVMarke.FocusedRowHandle = Redovi(m.GVMarke).FindIndex(Function(r) CStr(r("MV_NAZIV")) = "Zastava")
+            Assert.Equal({"Yugo"}, Redovi(m.GVTipovi).Select(Function(r) CStr(r("TV_NAZIV"))).ToArray())
+            m.GVMarke.FocusedRowHandle = Redovi(m.GVMarke).FindIndex(Function(r) CStr(r("MV_NAZIV")) = "Fiat")
+            Assert.Equal(0, m.GVTipovi.RowCount)
+            m.Close()
+        End Using
+    End Sub
+
 End Class

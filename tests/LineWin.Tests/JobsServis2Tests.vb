@@ -333,4 +333,56 @@ Public Class JobsServis2Tests
         End Using
     End Sub
 
+    ' A work order's line saved with a warranty date, then edited (its serial number) and saved again: the stored line
+    ' keeps its warranty date (the edit loads it back).
+    <Fact>
+    Public Sub SVNaloziStaKeepsTheWarrantyDateOfAnEditedLine()
+        Using f = Glavna()
+            Dim v = Pokreni(Of SVVozila)(f, f.rpSERVISI, f.btnSV_Vozila)
+            Klik(v.btnNovi)
+            v.txtSasija.Text = "WVWZZZ1KZ"
+            v.txtBoja.Text = "Crna"
+            v.cboMarka.EditValue = 1
+            v.cboOblik.EditValue = 1
+            v.cboVrsta.EditValue = 1
+            CType(v.GCTablice.DataSource, DataTable).Rows.Add("SA-123-BC", Today)
+            CType(v.GCVlasnici.DataSource, DataTable).Rows.Add("K1", Today, "Kupac d.o.o.")
+            CType(v.GCVozaci.DataSource, DataTable).Rows.Add("Marko Maric", "", "", "", "")
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(v.btnPrintaj)))
+            v.Close()
+            Dim napusti = Sub(c As Control) GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+            Dim n = Pokreni(Of SVNaloziForm)(f, f.rpSERVISI, f.btnSV_VelNalozi)
+            UDijalogu(Of SVNaloziZag)(Sub() Klik(n.btnNoviNalog),
+                                     Sub(d)
+                                         d.txtVozilo.Text = "SA-123-BC"
+                                         napusti(d.txtVozilo)
+                                         d.txtServiser.Text = "S1"
+                                         napusti(d.txtServiser)
+                                         Klik(d.btnSnimi)
+                                     End Sub)
+            Assert.True(SacekajDok(Function() n.GVZag.RowCount = 1 AndAlso n.btnNovaStavka.Enabled))
+            Dim jamstvo As New Date(2027, 6, 30)
+            Assert.Equal(0, UDijalogu(Of SVNaloziSta)(Sub() Klik(n.btnNovaStavka),
+                                                     Sub(d)
+                                                         d.txtSifra.Text = "D1"
+                                                         d.ceKolicina.EditValue = 2D
+                                                         d.deDatumJamstva.EditValue = jamstvo
+                                                         Klik(d.btnSnimi)
+                                                     End Sub))
+            Assert.True(SacekajDok(Function() n.GVSta.RowCount = 1))
+            n.GVSta.FocusedRowHandle = 0
+            Dim id = CInt(n.GVSta.GetDataRow(0)("SES_ID"))
+            Assert.Equal(0, UDijalogu(Of SVNaloziSta)(Sub() Klik(n.btnIzmijeniStavku),
+                                                     Sub(d)
+                                                         d.txtSerBr.Text = "SN-1"
+                                                         Klik(d.btnSnimi)
+                                                     End Sub))
+            Dim red = classServisiVozila.Nalozi_LoadSta(id).Tables(0).Rows(0)
+            Assert.Equal("SN-1", CStr(red("SES_SERBR")))
+            Assert.False(IsDBNull(red("SES_DATUMJAMSTVA")))
+            Assert.Equal(jamstvo, CDate(red("SES_DATUMJAMSTVA")).Date)
+            n.Close()
+        End Using
+    End Sub
+
 End Class
