@@ -385,4 +385,43 @@ Public Class JobsServis2Tests
         End Using
     End Sub
 
+    ' A work order's header with its DIZ box cleared is not saved: a message names the field and the dialog stays open;
+    ' with a whole number in the box it saves.
+    <Fact>
+    Public Sub SVNaloziZagWarnsOfAnEmptyDizAndSavesWithAWholeNumber()
+        Using f = Glavna()
+            Dim v = Pokreni(Of SVVozila)(f, f.rpSERVISI, f.btnSV_Vozila)
+            Klik(v.btnNovi)
+            v.txtSasija.Text = "WVWZZZ1KZ"
+            v.txtBoja.Text = "Crna"
+            v.cboMarka.EditValue = 1
+            v.cboOblik.EditValue = 1
+            v.cboVrsta.EditValue = 1
+            CType(v.GCTablice.DataSource, DataTable).Rows.Add("SA-123-BC", Today)
+            CType(v.GCVlasnici.DataSource, DataTable).Rows.Add("K1", Today, "Kupac d.o.o.")
+            CType(v.GCVozaci.DataSource, DataTable).Rows.Add("Marko Maric", "", "", "", "")
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(v.btnPrintaj)))
+            v.Close()
+            Dim napusti = Sub(c As Control) GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+            Dim n = Pokreni(Of SVNaloziForm)(f, f.rpSERVISI, f.btnSV_VelNalozi)
+            Dim otvoren = False
+            Dim poruke = UDijalogu(Of SVNaloziZag)(Sub() Klik(n.btnNoviNalog),
+                                                  Sub(d)
+                                                      d.txtVozilo.Text = "SA-123-BC"
+                                                      napusti(d.txtVozilo)
+                                                      d.txtServiser.Text = "S1"
+                                                      napusti(d.txtServiser)
+                                                      d.txtDiz.Text = ""
+                                                      Klik(d.btnSnimi)
+                                                      otvoren = d.Visible
+                                                      d.txtDiz.Text = "2"
+                                                      Klik(d.btnSnimi)
+                                                  End Sub)
+            Assert.Equal(1, poruke)
+            Assert.True(otvoren)
+            Assert.True(SacekajDok(Function() n.GVZag.RowCount = 1))
+            n.Close()
+        End Using
+    End Sub
+
 End Class
