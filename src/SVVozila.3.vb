@@ -239,6 +239,7 @@ Partial Public Class SVVozila
     End Sub
 
     Private Sub Brisi()
+        If gOnlineOffLine = 0 Then Exit Sub
         Dim mySifra As Integer = 0
         Dim myResult As String = ""
         ' With no focused row, or a value that cannot be converted, the ID falls back to 0, which
@@ -372,6 +373,7 @@ Partial Public Class SVVozila
     End Sub
 
     Private Sub Izmjeni()
+        If gOnlineOffLine = 0 Then Exit Sub
         Dim mySifra As Integer = 0
         Dim myDs As DataSet
         Dim myKubikaza As Decimal = 0
