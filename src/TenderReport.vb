@@ -27,6 +27,7 @@ Public Class TenderReport
 
         Catch ex As Exception
             ' Errors are only reported, and the report is still built, possibly without rows.
+            tService.Abort()
             GlobalServiceMessage("TenderReport", ex.ToString)
         End Try
 
