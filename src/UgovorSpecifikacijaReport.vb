@@ -35,7 +35,7 @@ Partial Public Class UgovorSpecifikacijaReport
             ' Only the first row's DATUM is read, and its month and year select the period's fixed
             ' resources. An empty result throws here and goes to the Catch, which leaves the
             ' report without data.
-            If ds.Tables(0).Rows(0)("DATUM") IsNot Nothing Then
+            If ds.Tables(0).Rows(0)("DATUM") IsNot Nothing AndAlso Not IsDBNull(ds.Tables(0).Rows(0)("DATUM")) Then
                 FiksniResursi(CShort(Month(CDate(ds.Tables(0).Rows(0)("DATUM")))), CShort(Year(CDate(ds.Tables(0).Rows(0)("DATUM")))))
             End If
             PlateDataSet1.Tables.Clear()
