@@ -988,7 +988,7 @@ Public Class FakturePrintForm
         SlusajOdgovorTREMOLFiskalnihPrintera(bReklamni, myFazID)
         priPELDETIX.PrintRacun(myFazID, myBF, myRF, myPartner, myDTStavke, myDTNP, myVS, myBrojRacuna, False, sMessage)
         priPELDETIX.Dispose()
-        If Not String.IsNullOrEmpty(sMessage) Then fswIn.Dispose()
+        If Not String.IsNullOrEmpty(sMessage) AndAlso fswIn IsNot Nothing Then fswIn.Dispose()
     End Sub
 
     Private Sub PrintRacuna_RSAPI(ByRef strErr As String)
@@ -1060,7 +1060,7 @@ Public Class FakturePrintForm
         If Not IsDBNull(gDTFikalni.Rows(0)("model")) Then sModel = gDTFikalni.Rows(0)("model")
         priConfig.PrintRacuna(myFazID, myBF, myRF, myPartner, myDTStavke, myDTNP, myVS, myBrojRacuna, False, False, sModel, strErr)
         priConfig.Dispose()
-        If Not String.IsNullOrEmpty(strErr) Then fswIn.Dispose()
+        If Not String.IsNullOrEmpty(strErr) AndAlso fswIn IsNot Nothing Then fswIn.Dispose()
     End Sub
 
     Private Sub PrintRacuna_NSC(ByRef StrErr As String)
@@ -1077,7 +1077,7 @@ Public Class FakturePrintForm
         If Not IsDBNull(gDTFikalni.Rows(0)("model")) Then sModel = gDTFikalni.Rows(0)("model")
         priNSC.PrintRacuna(myFazID, myBF, myRF, myPartner, myDTStavke, myDTNP, myVS, myBrojRacuna, False, False, sModel, StrErr)
         priNSC.Dispose()
-        If Not String.IsNullOrEmpty(StrErr) Then fswIn.Dispose()
+        If Not String.IsNullOrEmpty(StrErr) AndAlso fswIn IsNot Nothing Then fswIn.Dispose()
     End Sub
 
     Private Sub PrintRacuna_ERP(ByRef sMessage As String)
@@ -1091,7 +1091,7 @@ Public Class FakturePrintForm
         SlusajOdgovorERPFiskalnihPrintera(bReklamni, myFazID)
         priERP.PrintRacuna(gDTFikalni.Rows(0)("outfolder"), myFazID, myBF, myRF, myPartner, myDTStavke, myDTNP, myVS, myBrojRacuna, False, sMessage)
         priERP.Dispose()
-        If Not String.IsNullOrEmpty(sMessage) Then fswIn.Dispose()
+        If Not String.IsNullOrEmpty(sMessage) AndAlso fswIn IsNot Nothing Then fswIn.Dispose()
     End Sub
 
     Private Sub PrintRacuna_FISLINK()
@@ -1110,7 +1110,7 @@ Public Class FakturePrintForm
         SlusajOdgovorFLINKFiskalnihPrintera(bReklamni, myFazID)
         priFlink.PrintRacuna(myFazID, myBF, myRF, myPartner, myDTStavke, myDTNP, myVS, myBrojRacuna, False, sMessage)
         priFlink.Dispose()
-        If Not String.IsNullOrEmpty(sMessage) Then fswIn.Dispose()
+        If Not String.IsNullOrEmpty(sMessage) AndAlso fswIn IsNot Nothing Then fswIn.Dispose()
     End Sub
     Private Sub PrintRacuna_HCP(ByRef sMessage As String)
         priHCP = New classHCPxml(gDTFikalni.Rows(0)("outfolder"))
@@ -1327,7 +1327,7 @@ Public Class FakturePrintForm
         Dim ic As Integer = 0
         ' This rereads until the file has text. Each read that does not throw adds one to ic, and
         ' the tenth ends the handler with an error while the watcher keeps running. A read that
-        ' throws is logged and retried without counting or waiting.
+        ' throws is logged, counts too and waits 200 ms; the tenth ends the loop.
         Do Until InputString <> ""
             Try
                 InputString = File.ReadAllText(e.FullPath)
@@ -1343,6 +1343,9 @@ Public Class FakturePrintForm
 
             Catch ex As Exception
                 ErrorLog("clasaFiskalnihSlusanja", "fswIn_Created", CStr(ic) & "---" & ex.Message)
+                ic += 1
+                If ic >= 10 Then Exit Do
+                Threading.Thread.Sleep(200)
             End Try
         Loop
 
@@ -1614,6 +1617,9 @@ Public Class FakturePrintForm
                 Loop
             Catch ex As Exception
                 ErrorLog("clasaFiskalnihSlusanja", "fswIn_Renamed", CStr(ic) & "---" & ex.Message)
+                ic += 1
+                If ic >= 10 Then Exit Do
+                Threading.Thread.Sleep(200)
             End Try
         Loop
         If InputString = "" Then Exit Sub
@@ -1625,8 +1631,7 @@ Public Class FakturePrintForm
             Dim s As String = InputString.Substring(ix + 14)
             s = s.Substring(1, 6)
             Dim fb As Integer = -1
-            Integer.TryParse(s, fb)
-            If fb <> -1 Then
+            If Integer.TryParse(s, fb) Then
                 classRMZag.Faktura_UbaciBF(myFazID, fb)
                 If _SetBFCallback IsNot Nothing Then
                     _SetBFCallback.Invoke(fb)
