@@ -78,7 +78,7 @@ Partial Public Class TouchPOSForm
         SlusajOdgovorTREMOLFiskalnihPrintera(Not String.IsNullOrEmpty(RFZaReklamirani), uZagID)
         cPELDETIX.PrintRacunPOS(myKupac, RFZaReklamirani, DTStavke, UplatnicaNP(TipUplate, IznosUplate), BrojRacuna, "", sMessage)
         cPELDETIX.Dispose()
-        If Not String.IsNullOrEmpty(sMessage) Then fswIn.Dispose()
+        If Not String.IsNullOrEmpty(sMessage) AndAlso fswIn IsNot Nothing Then fswIn.Dispose()
     End Sub
 
     ''' <summary>
