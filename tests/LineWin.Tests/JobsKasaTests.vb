@@ -271,4 +271,31 @@ Public Class JobsKasaTests
         Assert.Equal(2D, CDec(classCjenovnik.cacheSkladCijene.Rows.Find(New Object() {2, "A1"})("SKC_CIJENASA")))
     End Sub
 
+    ' A bill of 0.50 and the cash payment's button (type 0): paid is set to the bill, the change to 0.
+    <Fact>
+    Public Sub CashPaymentOfABillBelowOneSetsPaidToTheBill()
+        Using d As New TouchPlacanjeForm
+            d.ceIznosRacuna.EditValue = 0.5D
+            Dim gotovina As New DevExpress.XtraEditors.CheckButton With {.Tag = 1, .AccessibleDescription = "0"}
+            GetType(TouchPlacanjeForm).GetMethod("chkButtons_CheckedChanged", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(d, New Object() {gotovina, EventArgs.Empty})
+            Assert.Equal(0.5D, CDec(d.ceUplaceno.EditValue))
+            Assert.Equal(0D, CDec(d.ceKusur.EditValue))
+        End Using
+    End Sub
+
+    ' The reply file of the till's ERP printer (type 1) is gone when the watcher's event is handled: the till gives up
+    ' after its ten reads, about two seconds, and drops the watcher, instead of rereading the file for ever.
+    <Fact>
+    Public Sub TouchTillStopsReadingAReplyFileThatIsGone()
+        Using kasa As New TouchPOSForm(False)
+            Dim t = GetType(TouchPOSForm)
+            Dim fsw As New FileSystemWatcher
+            t.GetField("_SlusamKojiTipUredjaja", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(kasa, 1S)
+            t.GetProperty("fswIn", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(kasa, fsw)
+            Dim odgovor As New FileSystemEventArgs(WatcherChangeTypes.Changed, Path.GetTempPath(), "JobsKasaNema_" & Guid.NewGuid().ToString("N") & ".txt")
+            Dim citanje = System.Threading.Tasks.Task.Run(Sub() t.GetMethod("fswIn_Changed", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(kasa, New Object() {fsw, odgovor}))
+            Assert.True(citanje.Wait(20000))
+        End Using
+    End Sub
+
 End Class
