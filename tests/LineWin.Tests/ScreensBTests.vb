@@ -469,4 +469,27 @@ Public Class ScreensBTests
         End Using
     End Sub
 
+    ' The OLAP settings of a firm that has kept the user but not the server: the dialog shows the stored user, so that
+    ' accepting it does not write the designer's text over it.
+    <Fact>
+    Public Sub StatistikaRMPostavkeShowsTheStoredUserWhenNoServerIsSet()
+        Dim srv = FirmaSettingsEnum.OLAP_SQLServer.ToString, uid = FirmaSettingsEnum.OLAP_UID.ToString
+        Dim stari = {srv, uid}.Where(Function(k) FirmaSettings.Contains(k)).Select(Function(k) CType(FirmaSettings(k), classFirmaSettings)).ToList()
+        For Each s In stari
+            FirmaSettings.Remove(s.Naziv)
+        Next
+        FirmaSettings.Add(New classFirmaSettings With {.Naziv = uid, .Value1 = "olap", .Value2 = "", .uBazi = 1}, uid)
+        Try
+            Using f As New StatistikaRMPostavke
+                f.Show()
+                Assert.Equal("olap", f.txtUserID.Text)
+            End Using
+        Finally
+            FirmaSettings.Remove(uid)
+            For Each s In stari
+                FirmaSettings.Add(s, s.Naziv)
+            Next
+        End Try
+    End Sub
+
 End Class
