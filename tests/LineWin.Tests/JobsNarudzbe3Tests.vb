@@ -341,4 +341,21 @@ Public Class JobsNarudzbe3Tests
         Assert.Equal({"1 Dobavljac d.o.o.|Namirnice|24|34.1|0|0", "000001 Kupac d.o.o.|Namirnice|0|0|14|18"}, vrijednosti)
     End Sub
 
+    ' The goods' trade book of warehouse 1 kept at wholesale prices (SKL_VPC 1): the balance's caption says gross, as the
+    ' wholesale value column's does.
+    <Fact>
+    Public Sub GoodsTradeBookOfAWholesalePriceWarehouseCaptionsTheBalanceGross()
+        Dim r = classSklad.cacheSklad.Rows.Find(1S)
+        Dim staro = r("SKL_VPC")
+        r("SKL_VPC") = "1"
+        Try
+            Using t As New TKVReport(1, New Date(Today.Year, Today.Month, 1), Today, 0, False)
+                Assert.Equal(LR(1209, -1) & " (Bruto)", t.lblVPV2.Text)
+                Assert.Equal(LR(485, -1) & " " & LR(1209, -1) & " (Bruto)", t.lblSaldoVPV.Text)
+            End Using
+        Finally
+            r("SKL_VPC") = staro
+        End Try
+    End Sub
+
 End Class
