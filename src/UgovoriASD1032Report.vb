@@ -27,7 +27,7 @@ Public Class  UgovoriASD1032Report
             End If
             ' Only the first row's DATUM sets the period for the whole form. An empty table throws
             ' here and lands in the Catch, leaving the designer placeholder text.
-            If Not Ds.Tables(0).Rows(0).Item("DATUM") Is Nothing Then
+            If Not IsDBNull(Ds.Tables(0).Rows(0).Item("DATUM")) Then
                 FiksniResursi(Month(Ds.Tables(0).Rows(0).Item("DATUM")), Year(Ds.Tables(0).Rows(0).Item("DATUM")))
             End If
 
