@@ -24,7 +24,7 @@ Public Class UgovoriAUG1031Report
 
             ' Only the first row's DATUM sets the header period. An empty result throws here and
             ' ends in the Catch.
-            If dtSource.Tables(0).Rows(0).Item("DATUM") IsNot Nothing Then
+            If Not IsDBNull(dtSource.Tables(0).Rows(0).Item("DATUM")) Then
                 FiksniResursi(Month(dtSource.Tables(0).Rows(0).Item("DATUM")), Year(dtSource.Tables(0).Rows(0).Item("DATUM")))
             End If
 
