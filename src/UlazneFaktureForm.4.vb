@@ -170,7 +170,7 @@ Partial Public Class UlazneFaktureForm
             If ceIznosTroska.EditValue = 0 Then ceIznosTroska.EditValue = ceIznosSaPDV.EditValue - cePDVDa.EditValue
         Else
             ' Outside the VAT system, VAT is zero and the cost equals the gross amount.
-            If cePDVDa.EditValue = 0 Then cePDVDa.EditValue = FMDec(0, 2)
+            cePDVDa.EditValue = FMDec(0, 2)
             If ceIznosTroska.EditValue = 0 Then ceIznosTroska.EditValue = ceIznosSaPDV.EditValue
         End If
     End Sub
@@ -258,6 +258,7 @@ Partial Public Class UlazneFaktureForm
             frmDocUpload.DocID = DocId
             frmDocUpload.SetDocCallback = New SetPartnerDelegat(AddressOf UploadIztempCallback)
             Call frmDocUpload.ShowDialog()
+            frmDocUpload.Dispose()
         End If
 
     End Sub
@@ -342,6 +343,7 @@ Partial Public Class UlazneFaktureForm
                 End If
 
             Catch ex As Exception
+                clAsync.Abort()
                 GlobalServiceMessage(Me.GetType().Name & "-" & GetCurrentMethod.Name, ex.ToString)
                 Exit Sub
             End Try
@@ -385,7 +387,7 @@ Partial Public Class UlazneFaktureForm
     Private Sub lblPDVNe_Click(sender As Object, e As EventArgs) Handles lblPDVNe.Click
         ' Moves the whole VAT amount into the non-deductible field, so cost becomes the full
         ' gross. For example, gross 117 with VAT 17 gives PDVNe 17, PDVDa 0.00 and cost 117.
-        cePDVNe.EditValue = cePDVDa.EditValue
+        If cePDVDa.EditValue <> 0 Then cePDVNe.EditValue = cePDVDa.EditValue
         cePDVDa.EditValue = FMDec(0, 2)
         ceIznosTroska.EditValue = ceIznosSaPDV.EditValue
         txtSifra.Focus()
