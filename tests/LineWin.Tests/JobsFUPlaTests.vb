@@ -318,4 +318,23 @@ Public Class JobsFUPlaTests
         End Using
     End Sub
 
+    ' A contract for work in RS of the copyright kind (rgVrsta 1) whose net is typed: the gross is worked back from it, and
+    ' the tax base is the whole base, as the calculation from the gross takes it for this kind (PreracunRS).
+    <Fact>
+    Public Sub ServiceContractInRsOfTheCopyrightKindTaxesTheWholeBaseWhenTheNetIsTyped()
+        Using f As New MainForm
+            Dim u = Pokreni(Of UgovoriODForm)(f, f.rpPLACE, f.btnPLAUgovori)
+            Klik(u.btnNovi)
+            u.rgEntiteti.EditValue = 1S
+            u.rgVrsta.SelectedIndex = 1
+            u.ceNeto.EditValue = 1000D
+            NapustiPolje(u.ceNeto)
+            Assert.True(CDec(u.ceBruto.EditValue) > 1000D)
+            Assert.True(CDec(u.cePIO.EditValue) > 0D)
+            Assert.Equal(CDec(u.ceOsnovica.EditValue), CDec(u.ceOsnovicaPoreza.EditValue))
+            Klik(u.btnIzlaz)
+            u.Close()
+        End Using
+    End Sub
+
 End Class

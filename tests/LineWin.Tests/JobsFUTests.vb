@@ -205,4 +205,24 @@ Public Class JobsFUTests
         End Using
     End Sub
 
+    ' The non-deductible VAT label of an incoming invoice (lblPDVNe) moves the VAT typed into the non-deductible field and
+    ' makes the cost the whole gross; a second click, with no deductible VAT left, keeps the amount moved.
+    <Fact>
+    Public Sub IncomingInvoiceKeepsTheNonDeductibleVatOnASecondClickOfItsLabel()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim u = Pokreni(Of UlazneFaktureForm)(f, f.rpFU, f.btnUlazneFakture)
+            Klik(u.btnNovi)
+            u.ceIznosSaPDV.EditValue = 117D
+            u.cePDVDa.EditValue = 17D
+            Klik(u.lblPDVNe)
+            Assert.Equal(17D, CDec(u.cePDVNe.EditValue))
+            Klik(u.lblPDVNe)
+            Assert.Equal(17D, CDec(u.cePDVNe.EditValue))
+            Assert.Equal(0D, CDec(u.cePDVDa.EditValue))
+            Assert.Equal(117D, CDec(u.ceIznosTroska.EditValue))
+            u.Close()
+        End Using
+    End Sub
+
 End Class
