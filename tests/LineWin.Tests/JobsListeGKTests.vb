@@ -225,4 +225,29 @@ Public Class JobsListeGKTests
         End Using
     End Sub
 
+    ' The suppliers' payment orders (as above) of P1's listed invoice DOK-4 (150), ticked, with the supplier's code then
+    ' changed to P2 and no refresh: the order pays P1, whose invoice it is, not P2.
+    <Fact>
+    Public Sub SupplierPaymentOrderPaysTheSupplierWhoseInvoicesAreListed()
+        JobsGKUpitTests.NaloziSPartnerima()
+        Using f As New MainForm
+            Dim v = Otvori(Of VirmaniForm)(f, f.rpALATI, f.ALVirmani)
+            GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(v, New Object() {EventArgs.Empty})
+            Assert.Equal(0, UDijalogu(Of VirmaniDobavForm)(Sub() v.comboOpcije.SelectedIndex = 5,
+                                                           Sub(z)
+                                                               z.txtDobavljac.Text = "P1"
+                                                               JobsBezMenija2Tests.NapustiPolje(z.txtDobavljac)
+                                                               Klik(z.btnOsvjezi)
+                                                               Izbor(z).SelectRow(0, True)
+                                                               z.txtDobavljac.Text = "P2"
+                                                               JobsBezMenija2Tests.NapustiPolje(z.txtDobavljac)
+                                                               Klik(z.btnPrenesi)
+                                                           End Sub))
+            Dim redovi = CType(v.GControl.DataSource, DataTable).Rows.Cast(Of DataRow)().ToList()
+            Assert.Equal({"DOK-4"}, redovi.Select(Function(r) CStr(r("VI_PNB"))))
+            Assert.StartsWith("Kupac Jedan,", CStr(redovi(0)("VI_PRIM")))
+            v.Close()
+        End Using
+    End Sub
+
 End Class

@@ -382,4 +382,23 @@ Public Class JobsPodforme3Tests
         End Using
     End Sub
 
+    ' VirmaniDatumForm's Save with no date chosen: the ticked orders keep their dates (1 January 0001 was sent to the
+    ' service and became their date).
+    <Fact>
+    Public Sub VirmaniDatumWithoutADateKeepsTheChosenOrdersDates()
+        Using f = Glavna()
+            Dim v = Virmani(f)
+            Oznake(v).SelectRow(0, True) : Oznake(v).SelectRow(1, True)
+            Dim prije = Kolona(v, "VI_DATUM")
+            UDijalogu(Of VirmaniDatumForm)(Sub() v.comboOpcije.SelectedIndex = 21,
+                                           Sub(d)
+                                               ZatvoriOsim(Of VirmaniDatumForm)(Sub() Klik(d.btnSnimi))
+                                               Klik(d.btnOtkazi)
+                                           End Sub)
+            Sacekaj()
+            Assert.Equal(prije, Kolona(v, "VI_DATUM"))
+            Klik(v.btnIzlaz)
+        End Using
+    End Sub
+
 End Class

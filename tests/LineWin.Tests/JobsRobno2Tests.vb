@@ -439,4 +439,35 @@ Public Class JobsRobno2Tests
         End Using
     End Sub
 
+    ' btnMPKalkulacije: a dependent cost of goods not yet invoiced (the calculation's "unbilled goods" ticked) keeps its
+    ' delivery note's caption and no VAT row once its cost type is chosen.
+    <Fact>
+    Public Sub UnbilledGoodsDependentCostKeepsItsCaptionOnceItsCostIsChosen()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim k = Kalkulacija(f)
+            Klik(k.btnIzmjeniZaglavlje)
+            k.chkNefakturisanaRoba.Checked = True
+            Dim faktura As String = Nothing
+            Dim pdv = DevExpress.XtraLayout.Utils.LayoutVisibility.Always
+            Dim greska As Exception = Nothing
+            JobsPodformeTests.UDijalogu(Of ZavisniTroskoviForm)(Sub() Klik(k.btnNoviZavisni),
+                                                               Sub(d)
+                                                                   Try
+                                                                       d.LookUpZavisniTrosak.EditValue = CType(d.LookUpZavisniTrosak.Properties.DataSource, DataTable).Rows(0)("VM")
+                                                                       faktura = d.lblFaktura.Text
+                                                                       pdv = d.lblPDV.Visibility
+                                                                   Catch ex As Exception
+                                                                       greska = ex
+                                                                   Finally
+                                                                       d.Close()
+                                                                   End Try
+                                                               End Sub)
+            If greska IsNot Nothing Then Throw greska
+            Assert.Equal(LR(444, -1), faktura)
+            Assert.Equal(DevExpress.XtraLayout.Utils.LayoutVisibility.Never, pdv)
+            ZatvoriPoruke(Sub() k.Close())
+        End Using
+    End Sub
+
 End Class
