@@ -204,7 +204,9 @@ Partial Public Class RadniNalogForm
         PopulateGridZaglavljaSinhrono()
 
         If GVZag.RowCount > 0 Then
-            PopulateGridStavke(GVZag.GetFocusedRowCellValue(colRMZ_ID), GVZag.GetFocusedRowCellValue(colRMZ_OTAC_ID))
+            isLoading = False
+            GVZag_FocusedRowChanged(GVZag, New DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs(DevExpress.XtraGrid.GridControl.InvalidRowHandle, GVZag.FocusedRowHandle))
+            isLoading = True
         Else
             GCSta.DataSource = Nothing
             ' With no headers, the buttons are re-evaluated here, because FocusedRowChanged will
@@ -429,7 +431,7 @@ Partial Public Class RadniNalogForm
         myDokPrateci = GVZag.GetRowCellValue(0, colRMZ_DOKPRATECI)
         ' The partner is shown as "code - name" only when a code exists, e.g. code 105 gives "105
         ' - " followed by the partner name.
-        If Not String.IsNullOrEmpty(GVZag.GetRowCellValue(0, colRMZ_PARTNER)) Then
+        If Not String.IsNullOrEmpty(Convert.ToString(GVZag.GetRowCellValue(0, colRMZ_PARTNER))) Then
             myPartner = GVZag.GetRowCellValue(0, colRMZ_PARTNER) & " - " & GVZag.GetRowCellValue(0, colPARTNERNAZIV)
         End If
 
@@ -452,7 +454,7 @@ Partial Public Class RadniNalogForm
             ' Reset on every row so the previous row's partner is not printed on a header without
             ' one.
             myPartner = ""
-            If Not String.IsNullOrEmpty(GVZag.GetRowCellValue(cnt, colRMZ_PARTNER)) Then
+            If Not String.IsNullOrEmpty(Convert.ToString(GVZag.GetRowCellValue(cnt, colRMZ_PARTNER))) Then
                 myPartner = GVZag.GetRowCellValue(cnt, colRMZ_PARTNER) & " - " & GVZag.GetRowCellValue(cnt, colPARTNERNAZIV)
             End If
 
