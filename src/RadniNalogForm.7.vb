@@ -155,7 +155,6 @@ Partial Public Class RadniNalogForm
             Else
                 .P47_RMZ_VOZAC = LookUpKomSkladiste.EditValue
             End If
-            .P47_RMZ_VOZAC = ""
             .P48_RMZ_NARUDZBA = ""
             .P49_RMZ_DATNARUDZBE = Date.MinValue
 
