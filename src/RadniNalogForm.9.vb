@@ -231,9 +231,13 @@ Partial Public Class RadniNalogForm
         ' The database delete runs before rows are removed from dtZag.
         classRMZag.Delete(s, c, 95)
 
+        Dim zaBrisanje As New System.Collections.Generic.List(Of DataRow)
         For Each r In CType(GVZag, ColumnView).GetSelectedRows
             i = r
-            dtZag.Rows.Remove(CType(GVZag, ColumnView).GetDataRow(i))
+            zaBrisanje.Add(CType(GVZag, ColumnView).GetDataRow(i))
+        Next
+        For Each dRow As DataRow In zaBrisanje
+            dtZag.Rows.Remove(dRow)
         Next
         GCZag.RefreshDataSource()
 
@@ -305,9 +309,13 @@ Partial Public Class RadniNalogForm
         myFasRowIndex = GVSta.FocusedRowHandle
         classRMSta.Delete(s, 3)
 
+        Dim zaBrisanje As New System.Collections.Generic.List(Of DataRow)
         For Each r In CType(GVSta, ColumnView).GetSelectedRows
             i = r
-            dtSta.Rows.Remove(CType(GVSta, ColumnView).GetDataRow(i))
+            zaBrisanje.Add(CType(GVSta, ColumnView).GetDataRow(i))
+        Next
+        For Each dRow As DataRow In zaBrisanje
+            dtSta.Rows.Remove(dRow)
         Next
         GCSta.RefreshDataSource()
 
@@ -372,6 +380,7 @@ Partial Public Class RadniNalogForm
                 ZaKupcaValidacija = False
             End If
             p.Close()
+            p.Dispose()
         End If
         cPartner.Dispose()
         If ZaKupcaValidacija Then
@@ -411,6 +420,7 @@ Partial Public Class RadniNalogForm
                 lbnObrJed.Text = ""
             End If
             frm.Close()
+            frm.Dispose()
         End If
     End Sub
     Private Sub ObrJedCallBack(ByVal id As String, ByVal naziv As String)
