@@ -287,6 +287,11 @@ Partial Public Class RadniNalogServisaForm
     End Sub
 
     Private Sub HandleCallBackComboi(ByVal rezult As IAsyncResult)
+        Try
+            DirectCast(rezult.AsyncState, ComboDelegat).EndInvoke(rezult)
+        Catch ex As Exception
+            If Not IsDisposed AndAlso IsHandleCreated Then Me.BeginInvoke(New Action(Sub() GlobalServiceMessage("RadniNalogServisaForm-PopulateInicijalnoSviCombo", ex.ToString)))
+        End Try
     End Sub
 
     ''' <summary>
