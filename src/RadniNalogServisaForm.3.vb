@@ -548,6 +548,7 @@ Partial Public Class RadniNalogServisaForm
             SnimiStaThread.Start()
         Else
             OpcijaNijeDostupnaUOffLine()
+            AllOk = False
         End If
         Return AllOk
 
