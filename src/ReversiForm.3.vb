@@ -311,6 +311,14 @@ Partial Public Class ReversiForm
                 ' The new item is appended to the local table instead of reloading from the
                 ' database. Focus then moves to the row whose RES_ID equals staId, and a blank
                 ' item follows.
+                If GCSta.DataSource Is Nothing Then
+                    If dtSta Is Nothing OrElse dtSta.Columns.Count = 0 Then
+                        dtSta = classRMOffLine.cachoRM.Tables("tblRMSta").Clone
+                        dtSta.Rows.Clear()
+                    End If
+
+                    GCSta.DataSource = dtSta
+                End If
                 dtSta.Rows.Add(clSta.DodajDataRow(clSta, dtSta.NewRow))
                 GCSta.RefreshDataSource()
                 myFasRowIndex = GVSta.LocateByValue(0, colRES_ID, staId)
