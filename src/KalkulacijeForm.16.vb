@@ -301,7 +301,6 @@ Partial Public Class KalkulacijeForm
         ' Begin an async. call of the lengthy processing method in a new thread
 #Disable Warning BC42016 ' Konverzija iz „ComboDelegat“ u tip „AsyncCallback“ nije definisana.
         ' BeginInvoke runs PopulateInicijalnoSviCombo on a thread-pool thread.
-        ' HandleCallBackComboi is empty, so the end of that work is never observed.
         comboDlgt.BeginInvoke(AddressOf HandleCallBackComboi, comboDlgt)
 #Enable Warning BC42016 ' Konverzija iz „ComboDelegat“ u tip „AsyncCallback“ nije definisana.
     End Sub
@@ -312,6 +311,11 @@ Partial Public Class KalkulacijeForm
     End Sub
 
     Private Sub HandleCallBackComboi(ByVal rezult As IAsyncResult)
+        Try
+            DirectCast(rezult.AsyncState, ComboDelegat).EndInvoke(rezult)
+        Catch ex As Exception
+            If Not IsDisposed AndAlso IsHandleCreated Then Me.BeginInvoke(New Action(Sub() GlobalServiceMessage("KalkulacijeForm-PopulateInicijalnoSviCombo", ex.ToString)))
+        End Try
     End Sub
 
     ''' zaglavlje MAIN PROC preracunaj zaglavlje neto vpc
