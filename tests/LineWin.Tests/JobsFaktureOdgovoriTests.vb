@@ -316,4 +316,31 @@ Public Class JobsFaktureOdgovoriTests
         Return o
     End Function
 
+    ' A PRO reversal's DOA slip (the print menu's DOA, ReversiDOARpt from CloudRMServisi7 PrintRevers) in warehouse 3, which
+    ' has no fax stored: the slip's preview opens with the reversal's line.
+    <Fact>
+    Public Sub ReversalDOASlipOpensForAWarehouseWithNoFax()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim r = Otvori(Of ReversiForm)(f, f.rpPRO, f.btnPROReversi)
+            JobsDokumenti2Tests.Ucitana(r)
+            Assert.True(JobsProizvodnjaTests.Ucitan(r))
+            ZatvoriPoruke(Sub() Klik(r.btnNovoZaglavlje))
+            r.txtBroj.Text = "R-18"
+            Assert.True(JobsProizvodnjaTests.Ucitan(r))
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(r.btnSnimiZag)))
+            Assert.True(SacekajDok(Function() r.GVZag.RowCount = 1 AndAlso CInt(r.GVZag.GetFocusedRowCellValue(r.colREZ_ID)) > 0))
+            ZatvoriPoruke(Sub() Klik(r.btnNovaStavka))
+            ZatvoriPoruke(Sub() JobsDokumenti2Tests.Unesi(r.txtSifra, "A1"))
+            If r.txtSifraOpis.Text = "" Then r.txtSifraOpis.Text = "A1"
+            r.ceIzlaz.EditValue = 4D
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(r.btnSnimiSta)))
+            Assert.True(SacekajDok(Function() r.GVSta.RowCount = 1 AndAlso CInt(r.GVSta.GetRowCellValue(0, r.colRES_ID)) > 0))
+            ZatvoriPoruke(Sub() Klik(r.btnOtkaziSta))
+            Dim tekst = JobsBezMenija2Tests.TekstPregleda(Sub() GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(r.btnPrintDOA, New Object() {Nothing}))
+            ZatvoriPoruke(Sub() r.Close())
+            Assert.Contains("A1", tekst)
+        End Using
+    End Sub
+
 End Class

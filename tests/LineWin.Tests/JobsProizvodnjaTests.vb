@@ -269,4 +269,36 @@ Public Class JobsProizvodnjaTests
         End Using
     End Sub
 
+    ' A work order's waste warehouse (LookUpKomSkladiste, warehouse 3) chosen on the new header is saved with it: a new
+    ' screen's edit of the order shows it.
+    <Fact>
+    Public Sub RadniNalogKeepsTheWasteWarehouseOfItsHeader()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim r = Otvori(Of RadniNalogForm)(f, f.rpPRO, f.btnPRORadniNalozi)
+            Ucitana(r)
+            Assert.True(Ucitan(r))
+            ZatvoriPoruke(Sub() Klik(r.btnNovoZaglavlje))
+            r.LookUpSkladistaNa.EditValue = 3S
+            r.LookUpKomSkladiste.EditValue = 3S
+            Assert.Equal(1, Proizvodi(Sub() Klik(r.btnNoviArtikal), "A1", 10D))
+            r.txtBroj.Text = "1"
+            Assert.True(Ucitan(r))
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(r.btnSnimiZag)))
+            Assert.True(SacekajDok(Function() r.GVZag.RowCount = 1 AndAlso CInt(r.GVZag.GetFocusedRowCellValue(r.colRMZ_ID)) > 0))
+            ZatvoriPoruke(Sub() r.Close())
+        End Using
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim r = Otvori(Of RadniNalogForm)(f, f.rpPRO, f.btnPRORadniNalozi)
+            Ucitana(r)
+            Assert.True(SacekajDok(Function() r.GVZag.RowCount = 1))
+            ZatvoriPoruke(Sub() Klik(r.btnIzmjeniZaglavlje))
+            Assert.True(SacekajDok(Function() r.GVArtikli.RowCount = 1))
+            Assert.Equal("3", CStr(r.LookUpKomSkladiste.EditValue))
+            ZatvoriPoruke(Sub() Klik(r.btnOtkaziZag))
+            ZatvoriPoruke(Sub() r.Close())
+        End Using
+    End Sub
+
 End Class

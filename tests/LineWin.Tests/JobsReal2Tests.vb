@@ -199,4 +199,26 @@ Public Class JobsReal2Tests
         End Using
     End Sub
 
+    ' A lease contract's premises deleted in its edit (realUgovori, Izmjeni, the premises' Delete key) on a row other than the
+    ' contract's own row in the contracts' list, then the contract saved: the list still shows U-1 and U-2, each once.
+    <Fact>
+    Public Sub RealContractSavedAfterAPremisesDeleteKeepsTheOtherContractsRow()
+        Using f = JobsServisTests.Glavna()
+            Najam(f)
+            Dim u = Otvori(Of RealUgovoriForm)(f, f.rpREAL, f.realUgovori)
+            DrugiUgovor(u)
+            Dim red = JobsHotelTests.Redovi(u.GView).FindIndex(Function(r) CStr(r("UG_BROJUGOVORA")) = "U-1")
+            u.GView.FocusedRowHandle = red
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(u.btnIzmjeni)))
+            u.xTC.SelectedTabPage = u.xTPProstori
+            Assert.True(SacekajDok(Function() u.GWPoslovni.RowCount = 2))
+            u.GWPoslovni.FocusedRowHandle = 1 - red
+            Assert.Equal(0, ZatvoriPoruke(Sub() JobsDokumenti2Tests.Tipka(u.GWPoslovni, Keys.Delete)))
+            Assert.Equal(1, u.GWPoslovni.RowCount)
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(u.btnPrintaj)))
+            Assert.Equal({"U-1", "U-2"}, JobsHotelTests.Redovi(u.GView).Select(Function(r) CStr(r("UG_BROJUGOVORA"))).OrderBy(Function(x) x))
+            u.Close()
+        End Using
+    End Sub
+
 End Class
