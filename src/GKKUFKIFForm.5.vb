@@ -305,6 +305,7 @@ Partial Public Class GKKUFKIFForm
             SetHourGlass(True)
             Dim frm As New DocManUploadTempForm With {.NoviOpis = MyOpis, .Vrsta = DOCPARENT.KIF, .DocID = MyID, .SetDocCallback = New SetPartnerDelegat(AddressOf UploadIztempCallback)}
             frm.ShowDialog()
+            frm.Dispose()
         End If
     End Sub
     Friend Sub UploadIztempCallback(ByVal zaID As String, NoviDoc As String)
