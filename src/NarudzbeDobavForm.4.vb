@@ -616,6 +616,7 @@ Partial Public Class NarudzbeDobavForm
             frm = New DocManUploadTempForm() With {.NoviOpis = l_DOC_NoviOpis, .Vrsta = 2, .DocID = L_ID}
             frm.SetDocCallback = New SetPartnerDelegat(AddressOf UploadIztempCallback)
             frm.ShowDialog()
+            frm.Dispose()
         End If
     End Sub
 
