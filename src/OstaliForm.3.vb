@@ -318,6 +318,7 @@ Partial Public Class OstaliForm
             xForm.DocID = xID
             xForm.SetDocCallback = New SetPartnerDelegat(AddressOf UploadIztempCallback)
             xForm.ShowDialog()
+            xForm.Dispose()
         End If
     End Sub
     ''' <summary>
