@@ -70,6 +70,7 @@ Partial Public Class RadniNalogForm
         frm.DocID = ID
         frm.SetDocCallback = New SetPartnerDelegat(AddressOf UploadIztempCallback)
         frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
     Friend Sub UploadIztempCallback(zaID As String, NoviDoc As String)
