@@ -44,18 +44,18 @@ Public Class RMPrometSmjenePoArtReport
 
                 CloudServis.Close()
             Catch ex As WebException
+                CloudServis.Abort()
                 GlobalWebServiceMessage()
                 SetHourGlass(False)
                 ' Returns before titles, captions and data are set, so the report keeps its
                 ' designer placeholder texts and has no rows.
                 Exit Sub
             Catch ex As Exception
+                CloudServis.Abort()
                 GlobalServiceMessage("RMPrometSmjenePoArtReport", ex.ToString)
                 ex.ToString()
                 SetHourGlass(False)
                 Exit Sub
-            Finally
-                CloudServis.Abort()
             End Try
         End If
 
