@@ -231,12 +231,7 @@ Partial Public Class RadniNalogForm
         ' The database delete runs before rows are removed from dtZag.
         classRMZag.Delete(s, c, 95)
 
-        Dim zaBrisanje As New System.Collections.Generic.List(Of DataRow)
-        For Each r In CType(GVZag, ColumnView).GetSelectedRows
-            i = r
-            zaBrisanje.Add(CType(GVZag, ColumnView).GetDataRow(i))
-        Next
-        For Each dRow As DataRow In zaBrisanje
+        For Each dRow As DataRow In Array.ConvertAll(CType(GVZag, ColumnView).GetSelectedRows, Function(h As Integer) CType(GVZag, ColumnView).GetDataRow(h))
             dtZag.Rows.Remove(dRow)
         Next
         GCZag.RefreshDataSource()
@@ -309,12 +304,7 @@ Partial Public Class RadniNalogForm
         myFasRowIndex = GVSta.FocusedRowHandle
         classRMSta.Delete(s, 3)
 
-        Dim zaBrisanje As New System.Collections.Generic.List(Of DataRow)
-        For Each r In CType(GVSta, ColumnView).GetSelectedRows
-            i = r
-            zaBrisanje.Add(CType(GVSta, ColumnView).GetDataRow(i))
-        Next
-        For Each dRow As DataRow In zaBrisanje
+        For Each dRow As DataRow In Array.ConvertAll(CType(GVSta, ColumnView).GetSelectedRows, Function(h As Integer) CType(GVSta, ColumnView).GetDataRow(h))
             dtSta.Rows.Remove(dRow)
         Next
         GCSta.RefreshDataSource()

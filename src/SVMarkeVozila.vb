@@ -435,13 +435,8 @@ IzlaziIzSuba:
 
             Me.PopulateGrid_Marke()
 
-            If myID = -1 Then
-                ' A new row is found by its returned ID, since name sorting decides where it
-                ' lands. An edited row is found the same way.
-                n = GVMarke.LocateByValue(0, colMV_ID, nNoviID)
-            Else
-                n = GVMarke.LocateByValue(0, colMV_ID, nNoviID)
-            End If
+            ' A new or edited row is found by its ID, since name sorting decides where it lands.
+            n = GVMarke.LocateByValue(0, colMV_ID, nNoviID)
 
             GVMarke.SelectRow(n)
             GVMarke.FocusedRowHandle = n
@@ -476,11 +471,7 @@ IzlaziIzSuba:
             ' previously focused type until focus changes.
             Me.PopulateGrid_Tipovi()
 
-            If myID = -1 Then
-                n = GVTipovi.LocateByValue(0, colTV_ID, nNoviID)
-            Else
-                n = GVTipovi.LocateByValue(0, colTV_ID, nNoviID)
-            End If
+            n = GVTipovi.LocateByValue(0, colTV_ID, nNoviID)
 
             GVTipovi.SelectRow(n)
             GVTipovi.FocusedRowHandle = n
@@ -514,11 +505,7 @@ IzlaziIzSuba:
 
             Me.PopulateGrid_Modeli()
 
-            If myID = -1 Then
-                n = GVModeli.LocateByValue(0, colMO_ID, nNoviID)
-            Else
-                n = GVModeli.LocateByValue(0, colMO_ID, nNoviID)
-            End If
+            n = GVModeli.LocateByValue(0, colMO_ID, nNoviID)
 
             GVModeli.SelectRow(n)
             GVModeli.FocusedRowHandle = n

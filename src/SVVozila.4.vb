@@ -12,8 +12,6 @@ Partial Public Class SVVozila
         ' Nothing is deleted while the focused handle is either of these two values.
         If GVTablice.FocusedRowHandle = Int32.MinValue Or GVTablice.FocusedRowHandle = -2147483646 Then Exit Sub
 
-        Dim pom As Integer
-
         ' The handles are read once from GetSelectedRows, and each row is removed as a DataRow
         ' object, not by index.
         For Each red As DataRow In Array.ConvertAll(GVTablice.GetSelectedRows, Function(h As Integer) GVTablice.GetDataRow(h))
@@ -55,8 +53,6 @@ Partial Public Class SVVozila
 
         If GVMotor.FocusedRowHandle = Int32.MinValue Or GVMotor.FocusedRowHandle = -2147483646 Then Exit Sub
 
-        Dim pom As Integer
-
         For Each red As DataRow In Array.ConvertAll(GVMotor.GetSelectedRows, Function(h As Integer) GVMotor.GetDataRow(h))
 
             CType(GCMotor.DataSource, DataTable).Rows.Remove(red)
@@ -69,8 +65,6 @@ Partial Public Class SVVozila
 
         If GVVlasnici.FocusedRowHandle = Int32.MinValue Or GVVlasnici.FocusedRowHandle = -2147483646 Then Exit Sub
 
-        Dim pom As Integer
-
         For Each red As DataRow In Array.ConvertAll(GVVlasnici.GetSelectedRows, Function(h As Integer) GVVlasnici.GetDataRow(h))
 
             CType(GCVlasnici.DataSource, DataTable).Rows.Remove(red)
@@ -82,8 +76,6 @@ Partial Public Class SVVozila
     Private Sub Brisi_Vozaca()
 
         If GVVozaci.FocusedRowHandle = Int32.MinValue Or GVVozaci.FocusedRowHandle = -2147483646 Then Exit Sub
-
-        Dim pom As Integer
 
         For Each red As DataRow In Array.ConvertAll(GVVozaci.GetSelectedRows, Function(h As Integer) GVVozaci.GetDataRow(h))
 

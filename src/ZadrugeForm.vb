@@ -533,14 +533,8 @@ Public Class ZadrugeForm
 
         ' ShowYesNo leaves the answer in gYesNo. Any non-zero value goes on to delete.
         If gYesNo <> 0 Then
-            Dim selectedRowHandle As Integer
             selectedRowHandles = GVSta.GetSelectedRows()
-            Dim redovi As New List(Of DataRow)
-            For Each rowHandle As Integer In selectedRowHandles
-                selectedRowHandle = CInt(rowHandle)
-                redovi.Add(GVSta.GetDataRow(selectedRowHandle))
-            Next rowHandle
-            For Each red As DataRow In redovi
+            For Each red As DataRow In Array.ConvertAll(selectedRowHandles, Function(h As Integer) GVSta.GetDataRow(h))
                 dtSta.Rows.Remove(red)
             Next
 
