@@ -292,33 +292,12 @@ Public Class JobsIzvjestajiTests
     ' opened anew lists that one definition.
     <Fact>
     Public Sub PaymentsPivotSavedTwiceKeepsOneDefinition()
-        Dim imenovano = Function(poziv As Action) As Integer
-                            Dim broj = 0
-                            Using t As New Timer With {.Interval = 100}
-                                AddHandler t.Tick, Sub()
-                                                       Dim m = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal AndAlso x.Visible)
-                                                       If m Is Nothing Then Exit Sub
-                                                       Dim sve As Func(Of Control, IEnumerable(Of Control)) = Nothing
-                                                       sve = Function(c) c.Controls.Cast(Of Control)().SelectMany(Function(d) {d}.Concat(sve(d)))
-                                                       Dim tb = sve(m).OfType(Of TextBox)().FirstOrDefault()
-                                                       Dim ok = sve(m).OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = DialogResult.OK OrElse b.Text.Replace("&", "").ToUpper() = "OK")
-                                                       If tb Is Nothing OrElse ok Is Nothing Then m.Close() : Exit Sub
-                                                       broj += 1
-                                                       tb.Text = "Smjene"
-                                                       ok.PerformClick()
-                                                   End Sub
-                                t.Start()
-                                poziv()
-                                t.Stop()
-                            End Using
-                            Return broj
-                        End Function
         Using f As New MainForm
             Dim h = f.Handle
             Dim p = Otvori(Of RMUpitnaPivotSmjene)(f, f.rpMP, f.btnMPPivotNacinPlacanja)
             JobsInventureTests.Ucitana(p)
-            Assert.Equal(1, imenovano(Sub() Klik(p.btnSnimi)))
-            Assert.Equal(0, imenovano(Sub() Klik(p.btnSnimi)))
+            Assert.Equal(1, Imenovano("Smjene", Sub() Klik(p.btnSnimi)))
+            Assert.Equal(0, Imenovano("Smjene", Sub() Klik(p.btnSnimi)))
             ZatvoriPoruke(Sub() p.Close())
             Dim q = Otvori(Of RMUpitnaPivotSmjene)(f, f.rpMP, f.btnMPPivotNacinPlacanja)
             JobsInventureTests.Ucitana(q)
@@ -326,5 +305,28 @@ Public Class JobsIzvjestajiTests
             ZatvoriPoruke(Sub() q.Close())
         End Using
     End Sub
+
+    ''' <summary>Runs the call; each input box it opens gets the name typed and OK; gives how many were answered.</summary>
+    Friend Shared Function Imenovano(ByVal naziv As String, ByVal poziv As Action) As Integer
+        Dim broj = 0
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim m = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal AndAlso x.Visible)
+                                   If m Is Nothing Then Exit Sub
+                                   Dim sve As Func(Of Control, IEnumerable(Of Control)) = Nothing
+                                   sve = Function(c) c.Controls.Cast(Of Control)().SelectMany(Function(d) {d}.Concat(sve(d)))
+                                   Dim tb = sve(m).OfType(Of TextBox)().FirstOrDefault()
+                                   Dim ok = sve(m).OfType(Of Button)().FirstOrDefault(Function(x) x.DialogResult = DialogResult.OK OrElse x.Text.Replace("&", "").ToUpper() = "OK")
+                                   If tb Is Nothing OrElse ok Is Nothing Then m.Close() : Exit Sub
+                                   broj += 1
+                                   tb.Text = naziv
+                                   ok.PerformClick()
+                               End Sub
+            t.Start()
+            poziv()
+            t.Stop()
+        End Using
+        Return broj
+    End Function
 
 End Class

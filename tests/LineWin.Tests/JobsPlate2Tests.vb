@@ -198,31 +198,10 @@ Public Class JobsPlate2Tests
     ' screen opened anew lists that one definition.
     <Fact>
     Public Sub PayrollStatisticsDefinitionSavedTwiceStaysOne()
-        Dim imenovano = Function(poziv As Action) As Integer
-                            Dim broj = 0
-                            Using t As New Timer With {.Interval = 100}
-                                AddHandler t.Tick, Sub()
-                                                       Dim m = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal AndAlso x.Visible)
-                                                       If m Is Nothing Then Exit Sub
-                                                       Dim sve As Func(Of Control, IEnumerable(Of Control)) = Nothing
-                                                       sve = Function(c) c.Controls.Cast(Of Control)().SelectMany(Function(d) {d}.Concat(sve(d)))
-                                                       Dim tb = sve(m).OfType(Of TextBox)().FirstOrDefault()
-                                                       Dim ok = sve(m).OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = DialogResult.OK OrElse b.Text.Replace("&", "").ToUpper() = "OK")
-                                                       If tb Is Nothing OrElse ok Is Nothing Then m.Close() : Exit Sub
-                                                       broj += 1
-                                                       tb.Text = "Kadrovi"
-                                                       ok.PerformClick()
-                                                   End Sub
-                                t.Start()
-                                poziv()
-                                t.Stop()
-                            End Using
-                            Return broj
-                        End Function
         Using f As New MainForm
             Dim st = JobsFUPlaTests.Pokreni(Of PlateStatistikaForm)(f, f.rpPLACE, f.btnPLAStatistika)
-            Assert.Equal(1, imenovano(Sub() Klik(st.btnSnimi1)))
-            Assert.Equal(0, imenovano(Sub() Klik(st.btnSnimi1)))
+            Assert.Equal(1, JobsIzvjestajiTests.Imenovano("Kadrovi", Sub() Klik(st.btnSnimi1)))
+            Assert.Equal(0, JobsIzvjestajiTests.Imenovano("Kadrovi", Sub() Klik(st.btnSnimi1)))
             st.Close()
             st = JobsFUPlaTests.Pokreni(Of PlateStatistikaForm)(f, f.rpPLACE, f.btnPLAStatistika)
             Assert.Equal({"Kadrovi"}, CType(st.LookUpKadrovska.Properties.DataSource, DataView).Cast(Of DataRowView)().Where(Function(r) CInt(r("STA_ID")) <> 0).Select(Function(r) CStr(r("STA_NAZIV"))).ToArray())
