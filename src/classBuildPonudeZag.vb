@@ -27,9 +27,12 @@ Public Class classBuildPonudeZag
         Catch ex As Exception
             WarningMessage(errMsg & " " & ex.ToString)
             Return Nothing
+        Finally
+            If client.State <> System.ServiceModel.CommunicationState.Closed Then client.Abort()
         End Try
-        ' On success the caller gets the first row of the first table. After a caught exception it
-        ' gets Nothing instead.
+        ' On success the caller gets the first row of the first table. After a caught exception, or
+        ' when no row comes back, it gets Nothing instead.
+        If ds Is Nothing OrElse ds.Tables.Count = 0 OrElse ds.Tables(0).Rows.Count = 0 Then Return Nothing
         Return ds.Tables(0).Rows(0)
     End Function
     ''' <summary>
@@ -54,6 +57,8 @@ Public Class classBuildPonudeZag
         Catch ex As Exception
             WarningMessage(errMsg & " " & ex.ToString)
             Return String.Empty
+        Finally
+            If client.State <> System.ServiceModel.CommunicationState.Closed Then client.Abort()
         End Try
         Return errMsg
     End Function
@@ -79,6 +84,8 @@ Public Class classBuildPonudeZag
         Catch ex As Exception
             WarningMessage(errMsg & " " & ex.ToString)
             Return 0
+        Finally
+            If client.State <> System.ServiceModel.CommunicationState.Closed Then client.Abort()
         End Try
         Return PonudaID
     End Function
@@ -105,6 +112,8 @@ Public Class classBuildPonudeZag
             GlobalServiceMessage("classBuildPonude-PopulateGridZag", webex.Message)
         Catch ex As Exception
             WarningMessage(errMsg & " " & ex.Message)
+        Finally
+            If client.State <> System.ServiceModel.CommunicationState.Closed Then client.Abort()
         End Try
         Return ds
     End Function
@@ -124,6 +133,8 @@ Public Class classBuildPonudeZag
             GlobalServiceMessage("classBuildPonude-DajMiNoviBrojPonude", webex.Message)
         Catch ex As Exception
             WarningMessage("classBuildPonude-DajMiNoviBrojPonude:" & ex.Message)
+        Finally
+            If client.State <> System.ServiceModel.CommunicationState.Closed Then client.Abort()
         End Try
         Return Broj
     End Function
