@@ -359,6 +359,7 @@ Public Class classCRM
             If Not Closed Then BL.Abort()
         End Try
 
+        If dt Is Nothing OrElse dt.Rows.Count = 0 Then Return Nothing
         Return dt.Rows(0)
 
     End Function
