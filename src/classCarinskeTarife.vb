@@ -13,6 +13,7 @@ Public Class classCarinskeTarife
     Public Shared cacheCarinskeTarife_Tip As Integer = 0 'Tip refresha
     Public Shared cacheCarinskeTarife_IdleMinutes As Integer = 1 'Koliko minuta nakon zadnjeg refresha se može ponovno pozvati refresh
     Public Shared cacheCarinskeTarife_Nacin As Short = 0 'Nacin refresha (offline ili cloud)
+    Private Shared ReadOnly cacheCarinskeTarife_Lock As New Object
 
     Private _CT_ID As String
     Private _CT_NAZIV As String
@@ -118,6 +119,7 @@ Public Class classCarinskeTarife
             End If
         Catch ex As Exception
             ret = False
+            cc.Abort()
             GlobalServiceMessage("classCarinskeTarife-Brisi", ex.ToString)
         End Try
         Return ret
@@ -132,18 +134,22 @@ Public Class classCarinskeTarife
         Try
             ' The save runs asynchronously. The row is added to or accepted in the cache at once,
             ' before the server answers, and SnimiCallBack handles the outcome.
-            cc.BeginSnimi_CarinskeTarife(gFirmaGUID, isNew, Drow_DS(drow, False), snimiDelegat, cc)
-            If isNew = True Then
-                ' Rows.Add accepts drow only if it belongs to no table yet.
-                cacheCarinskeTarife.Rows.Add(drow)
-            Else
-                drow.AcceptChanges()
-            End If
+            SyncLock cacheCarinskeTarife_Lock
+                cc.BeginSnimi_CarinskeTarife(gFirmaGUID, isNew, Drow_DS(drow, False), snimiDelegat, cc)
+                If isNew = True Then
+                    ' Rows.Add accepts drow only if it belongs to no table yet.
+                    cacheCarinskeTarife.Rows.Add(drow)
+                Else
+                    drow.AcceptChanges()
+                End If
+            End SyncLock
+            Return True
         Catch ex As Exception
             ' An exception here comes from the Begin call, before Rows.Add, so only an edited row
             ' has anything to undo.
             If Not isNew Then drow.RejectChanges()
             GlobalServiceMessage("classCarinskeTarife-Snimi", ex.ToString)
+            Return False
         End Try
     End Function
 
@@ -152,6 +158,7 @@ Public Class classCarinskeTarife
         Dim rowID As String = String.Empty
         Try
             client.EndSnimi_CarinskeTarife(resault, rowID)
+            client.Close()
             ' An empty rowID means success. A numeric value is a message ID for LR; anything else
             ' is shown as text.
             If Not String.IsNullOrWhiteSpace(rowID) Then
@@ -164,9 +171,12 @@ Public Class classCarinskeTarife
                 ' local change is brought back in line with the server.
                 System.Threading.ThreadPool.QueueUserWorkItem(AddressOf QueueCarinskeTarife, 2)
             Else
-                WriteCacheXML_Async(cacheCarinskeTarife, "tblTarifeCarina", Now())
+                SyncLock cacheCarinskeTarife_Lock
+                    WriteCacheXML_Async(cacheCarinskeTarife, "tblTarifeCarina", Now())
+                End SyncLock
             End If
         Catch ex As Exception
+            client.Abort()
             ' Tip 0 reloads the saved copy from disk before refreshing from the cloud.
             System.Threading.ThreadPool.QueueUserWorkItem(AddressOf QueueCarinskeTarife, 0)
             GlobalServiceMessage("classCarinskeTarife-Callb", ex.ToString)
@@ -323,7 +333,8 @@ Public Class classCarinskeTarife
         End If
 
         ' Set before the service call, so a later Tip 4 call sees 2 and returns without starting a
-        ' second cloud refresh.
+        ' second cloud refresh. A failed call restores the previous value.
+        Dim prevNacin As Short = cacheCarinskeTarife_Nacin
         cacheCarinskeTarife_Nacin = 2
 
         If cacheCarinskeTarife_Tip = 2 Then
@@ -354,6 +365,7 @@ Public Class classCarinskeTarife
             OutBytes = cc.Refresh_CarinskeTarife(gFirmaGUID, ULCONVERSIONDATE, cacheCarinskeTarife_Tip, LASTREFRESH, outged)
             cc.Close()
         Catch ex As Exception
+            cc.Abort()
             outged = ex.ToString()
         End Try
 
@@ -451,6 +463,9 @@ Public Class classCarinskeTarife
 
             If Not fmain Is Nothing Then fmain.PrikazProgresaOsvjezavanja("Carinske tarife")
 
+        Else
+            cacheCarinskeTarife_Nacin = prevNacin
+            GlobalServiceMessage("classCarinskeTarife-Queue", outged)
         End If
     End Sub
 
