@@ -28,6 +28,7 @@ Partial Public Class classCjenovnik
             myCloudRefreshStream.Close()
 
         Catch ex As Exception
+            myCloudRefreshStream.Abort()
             err = ex.Message
 
         Finally
@@ -47,13 +48,17 @@ Partial Public Class classCjenovnik
 
             ' Read returns 0 only at the end of the stream. That final pass writes zero bytes and
             ' ends the loop.
-            Do
-                n = file.Read(buf, 0, 2048)
-                sFile.Write(buf, 0, n)
-                bytesRead = bytesRead + n
-            Loop Until n = 0
-            sFile.Flush()
-            sFile.Close()
+            Try
+                Do
+                    n = file.Read(buf, 0, 2048)
+                    sFile.Write(buf, 0, n)
+                    bytesRead = bytesRead + n
+                Loop Until n = 0
+                sFile.Flush()
+            Finally
+                sFile.Close()
+                file.Close()
+            End Try
             Threading.Thread.Sleep(33)
 
             Try
@@ -371,8 +376,9 @@ Partial Public Class classCjenovnik
             Threading.Thread.Sleep(10)
 
             ds = Unzip_SlobodniFajl_U_DS(fajlFullPath)
+            If ds Is Nothing Then Exit Sub
 
-            If ds.Tables("tblSkladCijene_Jedan").Rows.Count > 0 Then
+            If ds.Tables.Contains("tblSkladCijene_Jedan") AndAlso ds.Tables("tblSkladCijene_Jedan").Rows.Count > 0 Then
 
                 ' If the cache has not been built yet, Merge throws and a full reload runs
                 ' instead. The same happens on a schema clash.
@@ -442,8 +448,9 @@ Partial Public Class classCjenovnik
             Threading.Thread.Sleep(10)
 
             ds = Unzip_SlobodniFajl_U_DS(fajlFullPath)
+            If ds Is Nothing Then Exit Sub
 
-            If ds.Tables("tblSkladCijene").Rows.Count > 0 Then
+            If ds.Tables.Contains("tblSkladCijene") AndAlso ds.Tables("tblSkladCijene").Rows.Count > 0 Then
 
                 Try
                     cacheSkladCijene.Merge(ds.Tables("tblSkladCijene").Copy)
