@@ -443,10 +443,9 @@ Partial Public Class classCjenovnik
 
         Dim tblPumpeArtikli As New DataTable("PumpeArt")
 
-        ' The filter is not restricted to ZaSkladiste, so pump articles from every warehouse in
-        ' the cache are returned. The Pumpa column must be non-null in every row, because CBool
-        ' throws on DBNull, and And evaluates both sides.
-        Dim query = From skc In cacheSkladCijene Where skc("SKC_SIFRA") IsNot Nothing And CBool(skc("Pumpa")) = True Select SKC_SIFRA = skc("SKC_SIFRA"), SKC_CIJENASA = skc("SKC_CIJENASA")
+        ' Only pump articles of ZaSkladiste are returned. The Pumpa column must be non-null in
+        ' every row, because CBool throws on DBNull, and And evaluates both sides.
+        Dim query = From skc In cacheSkladCijene Where skc("SKC_SIFRA") IsNot Nothing And CBool(skc("Pumpa")) = True Where skc("SKC_SKLADISTE") = bos Select SKC_SIFRA = skc("SKC_SIFRA"), SKC_CIJENASA = skc("SKC_CIJENASA")
         If query IsNot Nothing Then
             tblPumpeArtikli = modPomocneFunkcije.query_to_DataTable(query)
         End If
