@@ -216,8 +216,10 @@ Public Class classDocumentManager
             End If
             cl.Close()
         Catch ex As Net.WebException
+            cl.Abort()
             Call GlobalServiceMessage("classDokumentManager-ListByIndexTableByFolder", ex.ToString)
         Catch ex As Exception
+            cl.Abort()
             WarningMessage(mess & " " & ex.ToString)
         End Try
 
@@ -288,11 +290,11 @@ Public Class classDocumentManager
                 strFullName = Path.GetFileName(strFoundFullPath)
                 Dim IndOtvorena As Integer = strFullName.IndexOf("(")
                 Dim IndZatvorena As Integer = strFullName.LastIndexOf(")")
-                If IndOtvorena <> -1 AndAlso IndZatvorena <> -1 Then
+                If IndOtvorena <> -1 AndAlso IndZatvorena > IndOtvorena Then
                     ' Text between the first "(" and the last ")" of the file name becomes srcRBR,
                     ' e.g. "Racun (15).pdf" gives "15". A name without both parentheses keeps the
                     ' RBR of the previous file, or "-2" for the first file. A ")" placed before
-                    ' the "(" makes the length negative, and Substring then throws.
+                    ' the "(" also keeps the previous RBR.
                     srcRBR = strFullName.Substring(IndOtvorena + 1, IndZatvorena - IndOtvorena - 1)
                 End If
                 Dim fs As New System.IO.FileStream(strFoundFullPath, System.IO.FileMode.Open,
@@ -413,6 +415,9 @@ Public Class classDocumentManager
                     Catch ex As Exception
                         WarningMessage(ex.ToString)
                     End Try
+                    fs.Close()
+                    fs.Dispose()
+                Else
                     fs.Close()
                     fs.Dispose()
                 End If
