@@ -65,6 +65,7 @@ Public Class classDrzaveKantoniOpcine
             Else
                 drow.AcceptChanges()
             End If
+            Return True
         Catch ex As Exception
 
             If Not isNew Then
@@ -85,6 +86,7 @@ Public Class classDrzaveKantoniOpcine
         Dim DRZAVA_ID As Integer = 0
         Try
             RetVal = client.EndSnimi_Drzava(resault, err_str, DRZAVA_ID)
+            client.Close()
             If Not String.IsNullOrWhiteSpace(err_str) Then
                 ' A numeric reply is a message number looked up through LR; any other text is
                 ' shown as it is.
@@ -115,6 +117,7 @@ Public Class classDrzaveKantoniOpcine
             ' file (Tip 0) followed by a sync.
             ThreadPool.QueueUserWorkItem(AddressOf QueueDrzave, 0)
             ModPomocneFunkcije.GlobalServiceMessage("classDrzava-SnimiCallb", ex.ToString)
+            client.Abort()
         End Try
     End Sub
 #End Region
@@ -134,6 +137,7 @@ Public Class classDrzaveKantoniOpcine
             Else
                 drow.AcceptChanges()
             End If
+            Return True
         Catch ex As Exception
 
             If Not isNew Then
@@ -150,6 +154,7 @@ Public Class classDrzaveKantoniOpcine
         Dim KANTON_ID As Integer = 0
         Try
             RetVal = client.EndSnimi_Kanton(resault, err_str, KANTON_ID)
+            client.Close()
             If Not String.IsNullOrWhiteSpace(err_str) Then
                 If IsNumeric(err_str) Then
                     ModPomocneFunkcije.ErrorMessage(ModPomocneFunkcije.LR(CInt(err_str), -1))
@@ -171,6 +176,7 @@ Public Class classDrzaveKantoniOpcine
         Catch ex As Exception
             ThreadPool.QueueUserWorkItem(AddressOf QueueKantoni, 0)
             ModPomocneFunkcije.GlobalServiceMessage("classDrzava-SnimiKantEnd", ex.ToString)
+            client.Abort()
         End Try
     End Sub
 #End Region
@@ -211,6 +217,7 @@ Public Class classDrzaveKantoniOpcine
         Dim GRAD_ID As Integer = 0
         Try
             RetVal = client.EndSnimi_Grad(resault, err_str, GRAD_ID)
+            client.Close()
             If Not String.IsNullOrWhiteSpace(err_str) Then
                 If IsNumeric(err_str) Then
                     ModPomocneFunkcije.ErrorMessage(ModPomocneFunkcije.LR(CInt(err_str), -1))
@@ -230,6 +237,7 @@ Public Class classDrzaveKantoniOpcine
         Catch ex As Exception
             ThreadPool.QueueUserWorkItem(AddressOf QueueGradovi, 0)
             ModPomocneFunkcije.GlobalServiceMessage("classDrzava-SnimiGradEnd", ex.ToString)
+            client.Abort()
         End Try
     End Sub
 #End Region
@@ -268,9 +276,8 @@ Public Class classDrzaveKantoniOpcine
                 If drow IsNot Nothing Then
                     cacheDrzave.Rows.Remove(drow)
                     cacheDrzave.AcceptChanges()
-                    ' When the last row is removed, the file on disk is not rewritten and still
-                    ' holds that row.
-                    If cacheDrzave.Rows.Count > 0 Then WriteCacheXML_Async(cacheDrzave, "tblDrzave", Now)
+                    ' The file on disk is rewritten even when the last row is removed.
+                    WriteCacheXML_Async(cacheDrzave, "tblDrzave", Now)
                 End If
 
             End If
@@ -278,6 +285,7 @@ Public Class classDrzaveKantoniOpcine
             ' Callers test for this prefix to tell a failed call from a refused delete.
             err_str = "ERROR:"
             ModPomocneFunkcije.GlobalServiceMessage("classDrzava-BrisiDrzava", ex.ToString)
+            client.Abort()
         End Try
         Return err_str
     End Function
@@ -311,13 +319,14 @@ Public Class classDrzaveKantoniOpcine
                 If drow IsNot Nothing Then
                     cacheKantoni.Rows.Remove(drow)
                     cacheKantoni.AcceptChanges()
-                    If cacheKantoni.Rows.Count > 0 Then WriteCacheXML_Async(cacheKantoni, "tblKantoni", Now)
+                    WriteCacheXML_Async(cacheKantoni, "tblKantoni", Now)
                 End If
 
             End If
         Catch ex As Exception
             err_str = "ERROR:"
             ModPomocneFunkcije.GlobalServiceMessage("classDrzava-BrisiKanton", ex.ToString)
+            client.Abort()
         End Try
         Return err_str
     End Function
@@ -351,13 +360,14 @@ Public Class classDrzaveKantoniOpcine
                 If drow IsNot Nothing Then
                     cacheGradovi.Rows.Remove(drow)
                     cacheGradovi.AcceptChanges()
-                    If cacheGradovi.Rows.Count > 0 Then WriteCacheXML_Async(cacheGradovi, "tblGradovi", Now)
+                    WriteCacheXML_Async(cacheGradovi, "tblGradovi", Now)
                 End If
 
             End If
         Catch ex As Exception
             err_str = "ERROR:"
             ModPomocneFunkcije.GlobalServiceMessage("classDrzava-BrisiGrad", ex.ToString)
+            client.Abort()
         End Try
         Return err_str
     End Function
@@ -467,6 +477,7 @@ Public Class classDrzaveKantoniOpcine
             CheckSumChanged = True
         Catch ex As Exception
             err = ex.ToString
+            client.Abort()
         End Try
         If err = "" Then
             ' Tables(0) holds the rows to load; Tables(1) lists the IDs to keep, and cached rows
@@ -612,6 +623,7 @@ Public Class classDrzaveKantoniOpcine
             CheckSumChanged = True
         Catch ex As Exception
             err = ex.ToString
+            client.Abort()
         End Try
         If err = "" Then
             Dim ds As DataSet = ModZipUnzip.UnZip_MS_HDD(New MemoryStream(ByteData))
@@ -736,6 +748,7 @@ Public Class classDrzaveKantoniOpcine
             CheckSumChanged = True
         Catch ex As Exception
             err = ex.ToString
+            client.Abort()
         End Try
         If err = "" Then
             Dim ds As DataSet = ModZipUnzip.UnZip_MS_HDD(New MemoryStream(ByteData))
