@@ -28,10 +28,12 @@ Public Class classEvents
             oProxyWS.Close()
             If sMsg <> String.Empty Then Call modPomocneFunkcije.WarningMessage(sMsg)
         Catch Ex As Net.WebException
+            oProxyWS.Abort()
             Call GlobalServiceMessage("classEvent-PopulateGrid", Ex.ToString)
             ds = Nothing
             Exit Function
         Catch ex As Exception
+            oProxyWS.Abort()
             ds = Nothing
             Call modPomocneFunkcije.WarningMessage(sMsg & " " & ex.ToString)
             Exit Function
