@@ -25,6 +25,7 @@ Public Class classEvsazaCardPeriodi
                 WarningMessage(sError)
             End If
         Catch ex As Exception
+            WS.Abort()
             snimiRez = -1
             GlobalServiceMessage("classEvsazaCardPeriod-Snimi", ex.ToString)
         End Try
@@ -49,6 +50,7 @@ Public Class classEvsazaCardPeriodi
             ds = ws.DajBonitetnePeriode(ModConstants.gFirmaGUID)
             ws.Close()
         Catch ex As Exception
+            ws.Abort()
             sError = ex.Message
         End Try
 
@@ -86,6 +88,7 @@ Public Class classEvsazaCardPeriodi
                 ErrorMessage(sError)
             End If
         Catch ex As Exception
+            ws.Abort()
             iret = False
             GlobalServiceMessage("classEvsazaCardPeriodi-Brisi", ex.ToString)
         End Try
