@@ -86,6 +86,14 @@ Public Class classEvsazaCardPopusti
                 dtOut.Columns("MKA_KARTICA").DefaultValue = 0D
                 dtOut.Columns("MKA_GORNJILIMIT").DefaultValue = 0D
                 dtOut.Columns("MKG_ID").DefaultValue = 0
+
+                ' Rows already in the table get the same starting values.
+                For Each r As DataRow In dtOut.Rows
+                    r("MKA_CASH") = 0D
+                    r("MKA_KARTICA") = 0D
+                    r("MKA_GORNJILIMIT") = 0D
+                    r("MKG_ID") = CShort(0)
+                Next
             End If
         End If
 
@@ -147,7 +155,7 @@ Public Class colEvsazaCardPopusti
     Friend Function Contains(ByVal Key As Integer) As Boolean
 
         Try
-            Dim x As String = CStr(myCol(Key).MKAGrupaArtikala)
+            Dim x As String = CStr(myCol(CStr(Key)).MKAGrupaArtikala)
             Return True
         Catch ex As Exception
             Return False
@@ -155,7 +163,7 @@ Public Class colEvsazaCardPopusti
     End Function
 
     Friend Sub Remove(ByRef Key As Short)
-        myCol.Remove(Key)
+        myCol.Remove(CStr(Key))
     End Sub
 
     Public Function GetEnumerator() As System.Collections.IEnumerator Implements System.Collections.IEnumerable.GetEnumerator
