@@ -73,7 +73,7 @@ Public Class colEvsazaCardVrste
     ' Uzmi podatak iz kolekcije
     Default Public ReadOnly Property Item(ByVal Key As Short) As classEvsazaCardVrste
         Get
-            Return CType(myCol.Item(Key), classEvsazaCardVrste)
+            Return CType(myCol.Item(CStr(Key)), classEvsazaCardVrste)
         End Get
     End Property
 
@@ -92,7 +92,7 @@ Public Class colEvsazaCardVrste
     Friend Function Contains(ByVal Key As Short) As Boolean
 
         Try
-            Dim x As String = CStr(myCol(Key).mkvNaziv)
+            Dim x As Object = myCol.Item(CStr(Key))
             Return True
         Catch ex As Exception
             Return False
@@ -101,7 +101,7 @@ Public Class colEvsazaCardVrste
 
     ' Izbrisi podatak iz kolekcije
     Friend Sub Remove(ByRef Key As Short)
-        myCol.Remove(Key)
+        myCol.Remove(CStr(Key))
     End Sub
 
     ' Vrti kroz FOR EACH petlju
