@@ -96,6 +96,7 @@ Public Class classEvsazaCardGrupe
                 End If
             End If
         Catch ex As Exception
+            ws.Abort()
             GlobalServiceMessage("classEvsazaCardGrupe-DajGrupu", ex.ToString)
         End Try
     End Sub
@@ -117,6 +118,7 @@ Public Class classEvsazaCardGrupe
             ds = ws.DajGrupeKartica(ModConstants.gFirmaGUID)
             ws.Close()
         Catch ex As Exception
+            ws.Abort()
             sError = ex.Message
         End Try
 
@@ -240,12 +242,12 @@ Public Class classEvsazaCardGrupe
                 Else
                     'u rezultatu nakon ||| su ID-jevi brojeva kartica koji imaju datu GRUPU kartica i iste se ne smiju obrisati
                     'ovdje ih dešifrujemo i ispišemo ih na message
-                    Dim slist() As String = sError.Split("|")
+                    Dim slist() As String = sError.Substring(If(sError.IndexOf("|||") >= 0, sError.IndexOf("|||") + 3, 0)).Split(New Char() {"|"c}, StringSplitOptions.RemoveEmptyEntries)
                     Dim i As Integer = 0
                     Dim msg As New System.Text.StringBuilder
 
                     For i = 0 To slist.GetLength(0) - 1
-                        ' Every piece must convert with CInt. An empty or non-numeric piece
+                        ' Every piece must convert with CInt. A non-numeric piece
                         ' throws, and the user then gets the message from the Catch instead of the
                         ' warning.
                         msg.AppendLine(" - " & LR(CInt(slist(i).ToString), -1))
