@@ -70,9 +70,11 @@ Public Class classExOfficeSta
             oProxyWS.Close()
             If sMsg <> "" Then Call WarningMessage("sMessage:" & sMsg)
         Catch Ex As Net.WebException
+            oProxyWS.Abort()
             Call GlobalServiceMessage("classExOfficeSta-PopulateGrid", Ex.ToString)
             Exit Function
         Catch ex As Exception
+            oProxyWS.Abort()
             Call modPomocneFunkcije.WarningMessage(ex.ToString)
             Exit Function
         End Try
