@@ -117,9 +117,11 @@ Public Class classExOfficeZag
             oProxyWS.Close()
             If sMsg <> "" Then Call modPomocneFunkcije.WarningMessage("sMessage:" & sMsg)
         Catch Ex As Net.WebException
+            oProxyWS.Abort()
             Call GlobalServiceMessage("classExOfficeZag-PopulateGridZag", Ex.ToString)
             Exit Function
         Catch ex As Exception
+            oProxyWS.Abort()
             Call modPomocneFunkcije.WarningMessage(ex.ToString)
             Exit Function
         End Try
