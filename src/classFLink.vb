@@ -40,7 +40,7 @@ Public Class classFLink
             Return Uspjesno
         End Try
 
-
+        Try
         ' A non-empty RF makes this a refund: only the K line carrying RF is written, with no
         ' invoice-number header.
         If Not String.IsNullOrEmpty(RF) Then
@@ -237,7 +237,7 @@ Public Class classFLink
                 Rabat = DTStavke.Rows(brItema).Item("RMS_VPC") - Rabat
                 Rabat = Rabat * Math.Abs(DTStavke.Rows(brItema).Item("RMS_IZLAZ"))
 
-                Rabat = FormatNumber(Rabat, 2)
+                Rabat = FormatNumber(Math.Abs(Rabat), 2)
 
 
 
@@ -359,6 +359,13 @@ Public Class classFLink
 
         End If
 
+        Finally
+            If Not streamWriter Is Nothing _
+                Then streamWriter.Close()
+            If Not fajlStream Is Nothing _
+                Then fajlStream.Close()
+        End Try
+
         ' The handle must be closed before the Delete below, because the stream was opened without
         ' FileShare.Delete. Closing also flushes the writer.
         If Not streamWriter Is Nothing _
@@ -410,6 +417,8 @@ Public Class classFLink
             strErr = "Imate problem sa pisanjem u TEMP Folder na vašem računaru. Pitajte sistem administratora da vam omogući pisanje u TEMP folder na računaru." & vbCrLf & "Dalje štampanje računa iz programa nije moguće po odabranom sistemu."
             Exit Sub
         End Try
+
+        Try
 
         ' A refund writes only the K line with BFzaStorno and no invoice-number header.
         If Not String.IsNullOrEmpty(BFzaStorno) Then
@@ -598,6 +607,13 @@ Public Class classFLink
             streamWriter.Flush()
 
         End If
+
+        Finally
+            If Not streamWriter Is Nothing _
+                Then streamWriter.Close()
+            If Not fajlStream Is Nothing _
+                Then fajlStream.Close()
+        End Try
 
         ' Closing releases the handle that the Delete below needs, since FileShare.Delete was not
         ' requested.
