@@ -67,6 +67,7 @@ Public Class classFaktureScheduler : Implements IDisposable
             errMsg = wsvc.LoadJobByID(gFirmaGUID, FazID)
             wsvc.Close()
         Catch ex As Exception
+            wsvc.Abort()
             GlobalServiceMessage(Me.GetType().Name & "-" & System.Reflection.MethodBase.GetCurrentMethod.Name, ex.ToString())
         End Try
         Return errMsg
@@ -86,6 +87,7 @@ Public Class classFaktureScheduler : Implements IDisposable
             errMsg = wsvc.LoadJobNameByName(gFirmaGUID, JobName)
             wsvc.Close()
         Catch ex As Exception
+            wsvc.Abort()
             GlobalServiceMessage("classRM-LoadJobByJobName", ex.ToString())
         End Try
         Return errMsg
