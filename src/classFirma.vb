@@ -29,7 +29,13 @@ Public Class classMojaFirmaImages
             fileName = "Firma\Footer" & GetFirma.ImageExtenzija
         End If
 
-        bytearray = _CloudDocumentManager.DownloadDocument(gFirmaGUID, fileName, result)
+        Try
+            bytearray = _CloudDocumentManager.DownloadDocument(gFirmaGUID, fileName, result)
+            _CloudDocumentManager.Close()
+        Catch
+            _CloudDocumentManager.Abort()
+            Throw
+        End Try
         If bytearray IsNot Nothing Then
             ' The stream is handed to the form and is not disposed here.
             Dim ms As New IO.MemoryStream(bytearray)
@@ -87,7 +93,14 @@ Public Class classMojaFirmaImages
 
     Private Shared Sub SaveImageCallBack(ByVal resault As IAsyncResult)
         Dim client As CloudDocumentManager.CloudDocumentManagerClient = DirectCast(resault.AsyncState, CloudDocumentManager.CloudDocumentManagerClient)
-        Dim status As String = client.EndUploadDocument(resault)
+        Dim status As String
+        Try
+            status = client.EndUploadDocument(resault)
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classMojaFirmaImages-SaveImageCallBack", ex.ToString)
+            Return
+        End Try
         If Not String.IsNullOrWhiteSpace(status) Then
             ' A numeric status is treated as a message number and looked up through LR; any other
             ' non-blank text is shown as it is.
@@ -112,8 +125,21 @@ Public Class classMojaFirmaImages
             fileName = "Footer" & GetFirma.ImageExtenzija
         End If
 
-        ' No callback is given, so the outcome of the delete is not reported here.
-        _CloudDocumentManager.BeginDeleteDocument(gFirmaGUID, "Firma", fileName, Nothing, Nothing)
+        ' The client is passed as the async state so the callback can end the call and close it.
+        _CloudDocumentManager.BeginDeleteDocument(gFirmaGUID, "Firma", fileName, New AsyncCallback(AddressOf DeleteImageCallBack), _CloudDocumentManager)
+    End Sub
+
+    Private Shared Sub DeleteImageCallBack(ByVal resault As IAsyncResult)
+        Dim client As CloudDocumentManager.CloudDocumentManagerClient = DirectCast(resault.AsyncState, CloudDocumentManager.CloudDocumentManagerClient)
+        Try
+            Dim status As String = client.EndDeleteDocument(resault)
+            client.Close()
+            ' A non-blank reply is the service's error text.
+            If Not String.IsNullOrWhiteSpace(status) Then ErrorMessage(status)
+        Catch ex As Exception
+            client.Abort()
+            GlobalServiceMessage("classMojaFirmaImages-DeleteImageCallBack", ex.ToString)
+        End Try
     End Sub
 End Class
 
