@@ -32,8 +32,9 @@ Public Class classGKServisi
             success = False
             WarningMessage(sMsg & ex.ToString)
         Finally
-            ' Close runs on every path, so the proxy is released even after a failed save.
-            proxy.Close()
+            ' The proxy is closed on every path, or aborted when the channel is faulted, so it is
+            ' released even after a failed save.
+            If proxy.State = ServiceModel.CommunicationState.Faulted Then proxy.Abort() Else proxy.Close()
         End Try
 
         Return success
@@ -61,6 +62,8 @@ Public Class classGKServisi
         Catch ex As Exception
             dt = Nothing
             WarningMessage(sMsg & ex.ToString)
+        Finally
+            If proxy.State <> ServiceModel.CommunicationState.Closed Then proxy.Abort()
         End Try
 
         Return dt
@@ -109,6 +112,8 @@ Public Class classGKServisi
         Catch ex As Exception
             dt = Nothing
             WarningMessage(sMsg & ex.ToString)
+        Finally
+            If proxy.State <> ServiceModel.CommunicationState.Closed Then proxy.Abort()
         End Try
 
         Return dt
@@ -138,7 +143,7 @@ Public Class classGKServisi
             ds = Nothing
             GlobalServiceMessage("classGKServisi-KufKif_Standard", ex.ToString)
         Finally
-            proxy.Close()
+            If proxy.State = ServiceModel.CommunicationState.Faulted Then proxy.Abort() Else proxy.Close()
         End Try
 
         ' Nothing is returned after an exception or when the service sends no DataSet.
@@ -168,7 +173,7 @@ Public Class classGKServisi
             ' Errors here are only logged and not shown, so callers just get Nothing.
             ds = Nothing
         Finally
-            proxy.Close()
+            If proxy.State = ServiceModel.CommunicationState.Faulted Then proxy.Abort() Else proxy.Close()
         End Try
 
         Return ds
