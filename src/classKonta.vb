@@ -204,6 +204,7 @@ Public Class classKonta
         Catch ex As Exception
             feedback = False
             If isNew = False Then drow.RejectChanges()
+            proxyCloudSif.Abort()
             GlobalServiceMessage("classKonta-Snimi", ex.ToString)
         End Try
         Return feedback
@@ -235,7 +236,11 @@ Public Class classKonta
             ThreadPool.QueueUserWorkItem(AddressOf QueueKonta, 0)
             GlobalServiceMessage("classKonta-SnimiCallback", ex.ToString)
         End Try
-        proxyCloudSif.Close()
+        If proxyCloudSif.State = CommunicationState.Faulted Then
+            proxyCloudSif.Abort()
+        Else
+            proxyCloudSif.Close()
+        End If
     End Sub
     Friend Shared Function Brisi(ByVal Konto As String) As Boolean
 
@@ -278,15 +283,14 @@ Public Class classKonta
                 If drow IsNot Nothing Then
                     cacheKonta.Rows.Remove(drow)
                     cacheKonta.AcceptChanges()
-                    ' When the last account is removed, the cache file is not rewritten.
-                    If cacheKonta.Rows.Count > 0 Then
-                        'Write to cash file
-                        WriteCacheXML_Async(cacheKonta, "tblKonta", Now)
-                    End If
+                    ' The cache file is rewritten, even when the last account is removed.
+                    'Write to cash file
+                    WriteCacheXML_Async(cacheKonta, "tblKonta", Now)
                 End If
             End If
         Catch ex As Exception
             feedback = False
+            proxyCloudSif.Abort()
             GlobalServiceMessage("classKonta-Brisi", ex.ToString)
         End Try
         Return feedback
@@ -422,6 +426,7 @@ Public Class classKonta
             byteResult = proxyRefreshByte.Refresh_Konta(gFirmaGUID, dfDateTime, cacheKonta_Tip, dfDateTimeTemp, Greska)
             proxyRefreshByte.Close()
         Catch ex As Exception
+            proxyRefreshByte.Abort()
             Greska = ex.ToString
         End Try
 
