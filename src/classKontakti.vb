@@ -251,6 +251,7 @@ Public Class classKontakti
 
         Catch ex As Exception
             sMessage = ex.Message
+            CloudKlubPotrosacaWS.Abort()
         End Try
     End Sub
     ''' <summary>
@@ -292,6 +293,7 @@ Public Class classKontakti
             myDT.AcceptChanges()
         Catch ex As Exception
             sMessage = ex.Message
+            CloudKlubPotrosacaWS.Abort()
 
         End Try
 
@@ -321,6 +323,7 @@ Public Class classKontakti
             End If
         Catch ex As Exception
             retVal = -1
+            CloudKlubPotrosacaWS.Abort()
             GlobalServiceMessage("classKontakti-Snimi", ex.ToString)
         End Try
 
@@ -343,6 +346,7 @@ Public Class classKontakti
 
         Catch ex As Exception
             retVal = ex.Message
+            CloudKlubPotrosacaWS.Abort()
             GlobalServiceMessage("classKontakti-IzmjeniBrojKartice", ex.ToString)
 
         End Try
@@ -376,6 +380,7 @@ Public Class classKontakti
 
             Catch ex As Exception
                 sMessage = ex.Message
+                CloudKlubPotrosacaWS.Abort()
 
             End Try
 
