@@ -138,6 +138,8 @@ Public Class classKursnaLista
                 WriteCacheXML_Async(cacheKursnaLista, "tblKursnaLista", Now)
             End If
         Catch ex As Exception
+            ws.Abort()
+            GlobalServiceMessage("classKursna-ImportCallBack", ex.ToString)
             ' Any failure still queues a refresh, so the cache is synced with the service again.
             ThreadPool.QueueUserWorkItem(New WaitCallback(AddressOf QueueKursnaLista), 2)
         End Try
@@ -251,6 +253,7 @@ Public Class classKursnaLista
             End If
         Catch ex As Exception
             bret = False
+            ws.Abort()
             GlobalServiceMessage("classKursna-Brisi", ex.ToString)
         End Try
         Return bret
@@ -299,6 +302,7 @@ Public Class classKursnaLista
             byteResult = ws.Refresh_KursnaLista(gFirmaGUID, dbLast, cacheKursnaLista_Tip, lastVersion, str)
             ws.Close()
         Catch ex1 As Exception
+            ws.Abort()
             ' A non-empty str skips the update below and leaves the cache as it was.
             str = " ws.Refresh - " & ex1.Message
         End Try
