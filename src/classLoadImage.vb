@@ -46,7 +46,18 @@ Class classLoadImage
 
         Dim result As Byte() = Nothing
         ' The document path is "Artikli\" plus the code plus the firm's image extension.
-        result = myService.DownloadDocument(gFirmaGUID, "Artikli\" & _Sifra & GetFirma().ImageExtenzija, retError)
+        Try
+            result = myService.DownloadDocument(gFirmaGUID, "Artikli\" & _Sifra & GetFirma().ImageExtenzija, retError)
+            myService.Close()
+        Catch ex As Exception
+            myService.Abort()
+            ' The form shows the error and ends its loading state; a closed form takes nothing.
+            Try
+                _clientApp.Invoke(_callClientRefresh, ex.Message, _Sifra, Nothing)
+            Catch exForma As InvalidOperationException
+            End Try
+            Return
+        End Try
 
         If result IsNot Nothing Then
             Dim ms As New System.IO.MemoryStream(result)
@@ -55,11 +66,13 @@ Class classLoadImage
                 Try
                     If Thread.CurrentThread.Name = "SlikaRefesh" Then
                         ' The stream is passed open, and the form's handler receives it.
-                        ' Exceptions from Invoke are discarded here.
+                        ' An exception of the form's handler is reported here; the abort of this
+                        ' thread that the handler makes is not.
                         _clientApp.Invoke(_callClientRefresh, retError, _Sifra, ms)
                     End If
 
-                Catch ex As Exception
+                Catch ex As Exception When Not TypeOf ex Is ThreadAbortException
+                    GlobalServiceMessage("classLoadImage-RefreshSlika", ex.ToString)
                 End Try
                 Thread.Sleep(1)
 
