@@ -66,6 +66,7 @@ Public Class classNaciniPlacanja
             End If
         Catch ex As Exception
             ret = False
+            cloudSifre.Abort()
             GlobalServiceMessage("classNP-Brisi", ex.ToString)
         End Try
 
@@ -88,16 +89,20 @@ Public Class classNaciniPlacanja
         Dim CallBack = New AsyncCallback(AddressOf SnimiCallBack)
 
         Try
-            cloudSifre.BeginSnimi_NacinPlacanja(gFirmaGUID, isNew, Drow_DS(drow, False), CallBack, cloudSifre)
+            Dim dsSnimi = Drow_DS(drow, False)
             If isNew Then
                 cacheNaciniPlacanja.Rows.Add(drow)
-            Else
+            End If
+            cloudSifre.BeginSnimi_NacinPlacanja(gFirmaGUID, isNew, dsSnimi, CallBack, cloudSifre)
+            If Not isNew Then
                 drow.AcceptChanges()
             End If
         Catch ex As Exception
             ret = False
             If Not isNew Then
                 drow.RejectChanges()
+            ElseIf drow.RowState <> DataRowState.Detached Then
+                cacheNaciniPlacanja.Rows.Remove(drow)
             End If
             GlobalServiceMessage("classNP-Snimi", ex.ToString)
         End Try
@@ -132,7 +137,7 @@ Public Class classNaciniPlacanja
                 WriteCacheXML_Async(cacheNaciniPlacanja, "tblNaciniPlacanja", Now)
             End If
         Catch ex As Exception
-            ThreadPool.QueueUserWorkItem(AddressOf classNapomene.QueueNapomene, 0)
+            ThreadPool.QueueUserWorkItem(AddressOf QueueNaciniPlacanja, 0)
             GlobalServiceMessage("classNP-SnimiEnd", ex.ToString)
         End Try
 
@@ -291,6 +296,7 @@ Public Class classNaciniPlacanja
             onlineUpdate = True
         Catch ex As Exception
             cloud_Error = ex.Message
+            cloudRefresh.Abort()
         End Try
 
         ' Any service error, including a caught exception, leaves the cache and the file as they
