@@ -35,6 +35,7 @@ Public Class classNapomene
             End If
         Catch ex As Exception
             RV = False
+            cl.Abort()
             If Not isNew Then
                 ' If the save cannot be sent, an edited row goes back to its last accepted values.
                 ' A new row was never added to the cache.
@@ -73,7 +74,7 @@ Public Class classNapomene
                     cacheNapomene.AcceptChanges()
                 Catch ex As Exception
                 End Try
-                WriteCacheXML_Async(cacheNapomene, "tblNapomene", Now)
+                WriteCacheXML_Async(cacheNapomene, "tblNapomene", cacheNapomene_Datum)
             End If
             cl.Close()
         Catch ex As Exception
@@ -106,10 +107,8 @@ Public Class classNapomene
                     cacheNapomene.Rows.Remove(row)
                 End If
                 cacheNapomene.AcceptChanges()
-                ' A cache that is now empty is not written to disk.
-                If cacheNapomene.Rows.Count > 0 Then
-                    WriteCacheXML_Async(cacheNapomene, "tblNapomene", Now)
-                End If
+                ' The cache is written to disk even when it is now empty.
+                WriteCacheXML_Async(cacheNapomene, "tblNapomene", cacheNapomene_Datum)
             End If
         Catch ex As Exception
             RV = False
@@ -157,6 +156,7 @@ Public Class classNapomene
             Byte_Array = cl.Refresh_Napomene(gFirmaGUID, vDatum, cacheNapomene_Tip, CloudUTC, res)
             cl.Close()
         Catch ex As Exception
+            cl.Abort()
             res = ex.Message
         End Try
         If res = String.Empty Then
@@ -242,14 +242,20 @@ Public Class classNapomene
         Try
             cacheNapomene.PrimaryKey = New DataColumn() {cacheNapomene.Columns("NAP_ID")}
             cacheNapomene.Columns("NAP_Aktivno").DefaultValue = 1
-            ' Now is read once here, so every new row gets this setup time, not the time it was
-            ' added.
+            ' The default holds the setup time; TableNewRow stamps each new row with the time it
+            ' is created.
             cacheNapomene.Columns("NAP_datum_vrijeme").DefaultValue = Now
+            RemoveHandler cacheNapomene.TableNewRow, AddressOf cacheNapomene_TableNewRow
+            AddHandler cacheNapomene.TableNewRow, AddressOf cacheNapomene_TableNewRow
         Catch ex As Exception
             MsgBox("Constructor Napomene " & ex.Message)
         End Try
         ' Set even if the key or defaults failed to apply.
         cacheNapomene_Constructed = True
+    End Sub
+
+    Private Shared Sub cacheNapomene_TableNewRow(ByVal sender As Object, ByVal e As DataTableNewRowEventArgs)
+        e.Row("NAP_datum_vrijeme") = Now
     End Sub
 
 End Class
