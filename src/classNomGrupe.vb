@@ -61,6 +61,7 @@ Public Class classNomGrupe
         service.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
         service.ClientCredentials.UserName.Password = gAutoLoginPassword
         service.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudSifrarnici"))
+        service.Abort()
         service = CType(resault.AsyncState, CloudSifrarniciClient)
         Dim rezultat As String = ""
         Try
@@ -76,15 +77,23 @@ Public Class classNomGrupe
                     ErrorMessage(rezultat)
                 End If
 
-                ' The cache already holds the rejected change, so a delta refresh (Tip 2) is
+                ' The cache already holds the rejected change, so a full refresh (Tip 1) is
                 ' queued to bring it back to the server state.
-                ThreadPool.QueueUserWorkItem(AddressOf QueueNomGrupe, 2)
+                ThreadPool.QueueUserWorkItem(AddressOf QueueNomGrupe, 1)
 
             Else
                 WriteCacheXML_Async(cacheNomGrupe, "tblNomGrupe", Now)
             End If
 
         Catch ex As Exception
+            GlobalServiceMessage("classNomGrupe-SnimiCallBack", ex.ToString)
+            ThreadPool.QueueUserWorkItem(AddressOf QueueNomGrupe, 1)
+        Finally
+            Try
+                service.Close()
+            Catch
+                service.Abort()
+            End Try
         End Try
 
     End Sub
@@ -129,16 +138,20 @@ Public Class classNomGrupe
                 If rw_del IsNot Nothing Then
                     cacheNomGrupe.Rows.Remove(rw_del)
                     cacheNomGrupe.AcceptChanges()
-                    ' An emptied cache is not written to disk.
-                    If cacheNomGrupe.Rows.Count > 0 Then
-                        WriteCacheXML_Async(cacheNomGrupe, "tblNomGrupe", Now)
-                    End If
+                    ' The cache is written to disk even when emptied.
+                    WriteCacheXML_Async(cacheNomGrupe, "tblNomGrupe", Now)
                 End If
             End If
 
         Catch ex As Exception
             rezultat = False
             GlobalServiceMessage("classNomGrupe-Brisi", ex.ToString)
+        Finally
+            Try
+                service.Close()
+            Catch
+                service.Abort()
+            End Try
         End Try
 
         Return rezultat
