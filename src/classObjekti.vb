@@ -132,10 +132,12 @@ Public Class classObjekti
             ds = client.Objekti_PopulateGrid(gFirmaGUID)
             client.Close()
         Catch E As Net.WebException
+            client.Abort()
             GlobalServiceMessage("classObjekti-PopulateGrid", E.ToString)
             PopulateGrid = Nothing
             Exit Function
         Catch E As Exception
+            client.Abort()
             WarningMessage(E.ToString)
             PopulateGrid = Nothing
             Exit Function
