@@ -74,9 +74,8 @@ Public Class classObrJed
 
                 End If
 
-                ' After a refused delete, an incremental refresh (Tip 2) resyncs the cache in the
-                ' background.
-                Threading.ThreadPool.QueueUserWorkItem(AddressOf QueueObrJed, 2)
+                ' After a refused delete, an incremental refresh (Tip 2) resyncs the cache.
+                QueueObrJed(2)
 
             Else
                 Dim drBrisano As DataRow = cacheObrJed.Rows.Find(ObrJedID)
@@ -91,6 +90,7 @@ Public Class classObrJed
 
         Catch ex As Exception
             ResultOK = False
+            wSVCSnimiSync.Abort()
             GlobalServiceMessage("classObrJed-Brisi", ex.ToString)
         End Try
 
@@ -138,9 +138,9 @@ Public Class classObrJed
             Message = e.Error.ToString
         Else
             Message = e.sMessage
+            newPLU = e.noviPLU
+            SnimiOBRID = e.Result
         End If
-        newPLU = e.noviPLU
-        SnimiOBRID = e.Result
 
         ' The form callback runs before the cache update below.
         _clientApp.Invoke(_callClient, New Object() {SnimiOBRID, newPLU, Message})
@@ -252,7 +252,7 @@ Public Class classObrJed
     Friend Shared Function PopulateObrJedGrid_LINQ() As DataTable
         Dim dt As New DataTable("ObrJed")
 
-        If classPartneri.cachePartneri IsNot Nothing Then
+        If cacheObrJed IsNot Nothing Then
             If cacheObrJed.Rows.Count > 0 Then
                 Dim query = From obr In cacheObrJed.AsEnumerable
                             Select OJ_ID = obr("OJ_ID"),
@@ -368,6 +368,7 @@ Public Class classObrJed
             FirstInSession = True
 
         Catch ex As Exception
+            ws.Abort()
             sMessage = " ws.Refresh - " & ex.Message
         End Try
 
