@@ -270,7 +270,10 @@ Partial Public Class classPOSKasa
         Catch pperr As Exception
             ' Any exception from the header, card or item saves lands here. The whole transaction
             ' is rolled back and the caller gets 0.
-            sqlTrans.Rollback()
+            Try
+                sqlTrans.Rollback()
+            Catch
+            End Try
             _GeneriraniID = 0
             ' Show any error message.
             WarningMessage(pperr.Message)
