@@ -115,7 +115,11 @@ Partial Public Class classPOSKasa
             ' which the items and the final callback then use. In offline mode zagID keeps the
             ' local NewInt value.
             zagID = New classRMSnimiZagAsync(True, razmjena, iskoristeniVaucer, LyonessCardID) With {.iTip = 1, .pomocniDT = DTNP}.SnimiZagSync(greska)
-            If Not String.IsNullOrEmpty(greska) Then WarningMessage(greska)
+            If Not String.IsNullOrEmpty(greska) Then
+                WarningMessage(greska)
+                razmjena.Dispose()
+                Exit Sub
+            End If
             Dim classSTA As classRMSnimiStaAsync
             classSTA = New classRMSnimiStaAsync
             Dim i As Integer
@@ -181,6 +185,7 @@ Partial Public Class classPOSKasa
         ' non-numeric entry throws before the connection opens.
         Dim sigurniNiz As String = String.Join(",", nizNaruzbi.Split(","c).Select(Function(idNar) CLng(idNar.Trim()).ToString()))
 
+        Try
         auxCon.Open()
         If narudzbeSuZaglavlja Then
             tuStr = "SET NOCOUNT ON " & vbNewLine
@@ -275,8 +280,10 @@ Partial Public Class classPOSKasa
             End If
         End If
 
+        Finally
         If auxCon.State = ConnectionState.Open Then auxCon.Close()
         auxCon.Dispose()
+        End Try
 
         ' Closing reports id 0 and no user to the callback.
         Me._callClientFinal("Vratia se Marko", 0, Nothing)
@@ -616,6 +623,12 @@ Partial Public Class classPOSKasa
                     If Not String.IsNullOrWhiteSpace(greska) Then WarningMessage(greska)
                 Catch ex As Exception
                     GlobalServiceMessage("classPOSKasa_" & System.Reflection.MethodInfo.GetCurrentMethod().Name, ex.ToString())
+                Finally
+                    Try
+                        initiateClient.Close()
+                    Catch
+                        initiateClient.Abort()
+                    End Try
                 End Try
 
             End If
