@@ -160,7 +160,9 @@ Partial Public Class classPOSKasa
         End If
         If dt.Rows.Count > 0 Then
             For iRBR = 0 To dt.Rows.Count - 1
-                dt.Rows.Item(iRBR)("KONOBAR") = String.Format("{0} {1}", mColUsers.Item(dt.Rows.Item(iRBR)("RMZ_USERID").ToString).Ime, mColUsers.Item(dt.Rows.Item(iRBR)("RMZ_USERID").ToString).Prezime)
+                If mColUsers.Contains(dt.Rows.Item(iRBR)("RMZ_USERID").ToString) Then
+                    dt.Rows.Item(iRBR)("KONOBAR") = String.Format("{0} {1}", mColUsers.Item(dt.Rows.Item(iRBR)("RMZ_USERID").ToString).Ime, mColUsers.Item(dt.Rows.Item(iRBR)("RMZ_USERID").ToString).Prezime)
+                End If
             Next
             ' AcceptChanges marks the rows unchanged, so the waiter names written above do not
             ' show up as pending edits.
@@ -183,7 +185,9 @@ Partial Public Class classPOSKasa
             bClose = True
             If dt.Rows.Count > 0 Then
                 For i As Integer = 0 To dt.Rows.Count - 1
-                    dt.Rows.Item(i)("KONOBAR") = String.Format("{0} {1}", mColUsers.Item(dt.Rows.Item(i)("RMZ_USERID").ToString).Ime, mColUsers.Item(dt.Rows.Item(i)("RMZ_USERID").ToString).Prezime)
+                    If mColUsers.Contains(dt.Rows.Item(i)("RMZ_USERID").ToString) Then
+                        dt.Rows.Item(i)("KONOBAR") = String.Format("{0} {1}", mColUsers.Item(dt.Rows.Item(i)("RMZ_USERID").ToString).Ime, mColUsers.Item(dt.Rows.Item(i)("RMZ_USERID").ToString).Prezime)
+                    End If
                 Next
                 dt.AcceptChanges()
             End If
