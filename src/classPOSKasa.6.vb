@@ -143,11 +143,10 @@ Partial Public Class classPOSKasa
 
         'UČITAVA ENTITET NAČINI PLAĆANJA - UPLATA ZA VIRMAN (NPVirman)
         StrSQL = "SET NOCOUNT ON " & vbNewLine
-        ' This reads line values, not payment amounts. It returns one row per sales line and
-        ' payment record of the same document, and only payment type 3 is kept further down.
-        StrSQL &= "SELECT dbo.tblRMSta.RMS_IZLAZMPV AS RMZ_UPLATA, dbo.tblFaktNP.NP_ID AS NPID " & vbNewLine
+        ' This reads payment amounts. It returns one row per payment record of the document,
+        ' and only payment type 3 is kept further down.
+        StrSQL &= "SELECT dbo.tblFaktNP.RMZ_UPLATA AS RMZ_UPLATA, dbo.tblFaktNP.NP_ID AS NPID " & vbNewLine
         StrSQL &= "FROM dbo.tblRMZag INNER JOIN " & vbNewLine
-        StrSQL &= " dbo.tblRMSta ON dbo.tblRMZag.RMZ_ID = dbo.tblRMSta.RMZ_ID INNER JOIN " & vbNewLine
         StrSQL &= " dbo.tblFaktNP ON dbo.tblRMZag.RMZ_ID = dbo.tblFaktNP.RMZ_ID " & vbNewLine
 
         If saNarudzbama = False Then
