@@ -80,22 +80,25 @@ Partial Public Class classPOSKasa
         oParam = New SqlParameter("@SMJENA", SqlDbType.Int) : oParam.Value = zaSmjenu : sqlComm.Parameters.Add(oParam)
         oParam = New SqlParameter("@SKLADISTE", SqlDbType.SmallInt) : oParam.Value = Prodavnica : sqlComm.Parameters.Add(oParam)
 
-        cnPos.Open()
-        ' CloseConnection makes R.Close close cnPos as well.
-        Dim R As SqlDataReader = sqlComm.ExecuteReader(CommandBehavior.CloseConnection)
-        sqlComm.Dispose()
+        Dim R As SqlDataReader = Nothing
+        Try
+            cnPos.Open()
+            ' CloseConnection makes R.Close close cnPos as well.
+            R = sqlComm.ExecuteReader(CommandBehavior.CloseConnection)
+            sqlComm.Dispose()
 
-        Dim Broj As String = ""
-        sMSGReturn.AppendLine("PODACI IZ LOKALNE BAZE:")
-        While R.Read
-            Broj = "Broj računa: " & R.Item("Broj")
-            ' Example: "Broj računa: 5" has 14 characters, so PadLeft adds 6 spaces to reach 20.
-            sMSGReturn.AppendLine("Kasa: " & R("RMZ_POS_KASA") & Broj.PadLeft(20, " "c))
-        End While
+            Dim Broj As String = ""
+            sMSGReturn.AppendLine("PODACI IZ LOKALNE BAZE:")
+            While R.Read
+                Broj = "Broj računa: " & R.Item("Broj")
+                ' Example: "Broj računa: 5" has 14 characters, so PadLeft adds 6 spaces to reach 20.
+                sMSGReturn.AppendLine("Kasa: " & R("RMZ_POS_KASA") & Broj.PadLeft(20, " "c))
+            End While
+        Finally
+            If R IsNot Nothing Then R.Close()
 
-        R.Close()
-
-        cnPos.Dispose()
+            cnPos.Dispose()
+        End Try
 
         Dim RM As New CloudRMPOS2.CloudRMPOS2Client
 
@@ -112,7 +115,8 @@ Partial Public Class classPOSKasa
             RM.Close()
             sMSGReturn.Append(Resp.sOdgovor)
         Catch ex As Exception
-
+            RM.Abort()
+            GlobalServiceMessage("classPOSKasa_" & System.Reflection.MethodBase.GetCurrentMethod().Name, ex.ToString)
         End Try
 
         Return sMSGReturn.ToString
@@ -168,9 +172,12 @@ Partial Public Class classPOSKasa
             RM.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRMServisi"))
             Try
                 ' The call is started without waiting for it, so only errors raised while starting
-                ' it reach the warning below.
+                ' it reach the warning below. The client is closed once the call completes: a close
+                ' right after the start would cancel the call still in flight.
+                AddHandler RM.POS_KrajSmjeneCompleted, Sub(s, e) ZatvoriKlijenta(RM)
                 RM.POS_KrajSmjeneAsync(gFirmaGUID, Prodavnica, Kasa, SmjenanaNivouProdavnice)
             Catch ex As Exception
+                RM.Abort()
                 WarningMessage("Došlo je do greške u komunikaciji prilikom zaključenja dana u programu!" & vbNewLine & _
                                "Današnji promet će se prikazivati i u narednoj smjeni dok ponovo ne odštampate dnevni izvještaj u OnLine modu.")
             End Try
@@ -194,9 +201,11 @@ Partial Public Class classPOSKasa
             REQ.Prodavnica = Prodavnica
             REQ.Korisnik = gAutoLoginKorisnik
             Try
+                AddHandler RM.POS_ZaPumpePresjekBezZakljucenjaCompleted, Sub(s, e) ZatvoriKlijenta(RM)
                 RM.POS_ZaPumpePresjekBezZakljucenjaAsync(REQ)
             Catch ex As Exception
-
+                RM.Abort()
+                GlobalServiceMessage("classPOSKasa_" & System.Reflection.MethodBase.GetCurrentMethod().Name, ex.ToString)
             End Try
         Else
             'Nista ne radimo u offline modu
@@ -356,5 +365,22 @@ Partial Public Class classPOSKasa
 
         Return dtStavke
     End Function
+
+    Private Shared Sub ZatvoriKlijenta(ByVal Klijent As System.ServiceModel.ICommunicationObject)
+        Try
+            Klijent.BeginClose(AddressOf ZatvoriKlijentaKraj, Klijent)
+        Catch
+            Klijent.Abort()
+        End Try
+    End Sub
+
+    Private Shared Sub ZatvoriKlijentaKraj(ByVal ar As IAsyncResult)
+        Dim Klijent As System.ServiceModel.ICommunicationObject = DirectCast(ar.AsyncState, System.ServiceModel.ICommunicationObject)
+        Try
+            Klijent.EndClose(ar)
+        Catch
+            Klijent.Abort()
+        End Try
+    End Sub
 
 End Class
