@@ -44,6 +44,7 @@ Partial Public Class classPOSKasa
                 xDS = client.UcitajPOSRacun(gFirmaGUID, RMZID)
                 client.Close()
             Catch ex As Exception
+                client.Abort()
                 GlobalServiceMessage("classPOSKasa_" & System.Reflection.MethodBase.GetCurrentMethod().Name, ex.ToString())
             End Try
         End If
@@ -242,6 +243,7 @@ Partial Public Class classPOSKasa
             Next
         End If
         nizFazova = String.Join(",", cistiNiz)
+        If cistiNiz.Count = 0 Then Return
 
         Dim Conn_r As New SqlClient.SqlConnection(GetDBLokalniPOS)
 
@@ -319,8 +321,15 @@ Partial Public Class classPOSKasa
         Dim xClient As New CloudRMServisi3.CloudRMServisi3Client
         xClient = DirectCast(Rezulzt.AsyncState, CloudRMServisi3.CloudRMServisi3Client)
         Dim err As String = String.Empty
-        Dim preostalo As Decimal = xClient.EndMaksimalniDugPartnera_Preostalo(Rezulzt)
-        xClient.Close()
+        Dim preostalo As Decimal
+        Try
+            preostalo = xClient.EndMaksimalniDugPartnera_Preostalo(Rezulzt)
+            xClient.Close()
+        Catch ex As Exception
+            xClient.Abort()
+            GlobalServiceMessage("classPOSKasa-MaksimalniDugPartneraCallBack", ex.ToString())
+            Return
+        End Try
 
 
         CallClient(preostalo)
@@ -375,8 +384,16 @@ Partial Public Class classPOSKasa
         Dim xClient As New CloudRMServisi3.CloudRMServisi3Client
         xClient = DirectCast(Rezulzt.AsyncState, CloudRMServisi3.CloudRMServisi3Client)
         Dim err As String = String.Empty
-        Dim raspolozivo As Decimal = xClient.EndRaspolozivostArtiklaZaPOS(Rezulzt)
-        xClient.Close()
+        Dim raspolozivo As Decimal
+        Try
+            raspolozivo = xClient.EndRaspolozivostArtiklaZaPOS(Rezulzt)
+            xClient.Close()
+        Catch ex As Exception
+            ' A failed read still answers the form (0, as RaspolozivostArtiklaSYNC gives), whose
+            ' line entry waits for this answer.
+            xClient.Abort()
+            GlobalServiceMessage("classRM-RaspolozivostArtiklaCallBack", ex.ToString())
+        End Try
 
 
         ' The stock result goes through the same delegate as the debt result, so the form's
