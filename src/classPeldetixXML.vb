@@ -304,7 +304,7 @@ Public Class classPeldetixXML
 
 
         xwriter.WriteStartElement("TremolFpServer")
-        xwriter.WriteAttributeString("Command", "CashIn")
+        xwriter.WriteAttributeString("Command", "CashOut")
 
         xwriter.WriteStartElement("Cash")
         xwriter.WriteAttributeString("Amount", XmlConvert.ToString(Math.Abs(FMDec(decIznos, 2))))
@@ -387,6 +387,7 @@ Public Class classPeldetixXML
         ' Receipts are written in code page 852, while every other command file uses UTF-8. The
         ' XML declaration names the encoding passed here.
         xwriter = New XmlTextWriter(XMLFileName, System.Text.Encoding.GetEncoding(852))
+        Try
         xwriter.Formatting = Formatting.Indented
         xwriter.WriteStartDocument()
 
@@ -427,8 +428,8 @@ Public Class classPeldetixXML
             End If
             ' Only PeldetixKol returns "error", so this check matters only for models other than
             ' "f". The jump skips the remaining items, the payments and the footer lines. The
-            ' end-element and close calls after the label still run, so Prodaja.xml is left with
-            ' what was written so far.
+            ' end-element and close calls after the label still run, and Prodaja.xml is then
+            ' deleted.
             If strKol = "error" Then
                 strErr = "Dužina količine je veća od 5 karaktera"
                 GoTo NemaTuOpreme
@@ -543,6 +544,16 @@ NemaTuOpreme:
 
         xwriter.Flush()
         xwriter.Close()
+        Catch
+            xwriter.Close()
+            System.IO.File.Delete(XMLFileName)
+            Throw
+        End Try
+        If strKol = "error" Then
+            System.IO.File.Delete(XMLFileName)
+            Return False
+        End If
+        Return True
     End Function
 
     ''' <summary>
@@ -578,8 +589,8 @@ NemaTuOpreme:
         End If
         ' Any partner other than the generic retail one must have a 13-character JIB, a street, a
         ' postal code and a city. All failures are collected before the jump to GrGr. The first
-        ' check assigns strErr and later ones append to it. On failure the file holds only the
-        ' root element and its attributes.
+        ' check assigns strErr and later ones append to it. On failure the file is deleted once
+        ' it is closed.
         If Partner <> GetFirma.GenerickiPartnerMaloprodaje Then
             Dim ObjPartner As New classPartneri(Partner)
             If Not ObjPartner.JIB.Length = 13 Then
@@ -838,6 +849,10 @@ GrGr:
 
         xwriter.Flush()
         xwriter.Close()
+        If Not IspravnoRac Then
+            System.IO.File.Delete(XMLFileName)
+        End If
+        Return IspravnoRac
     End Function
 
     ''' <summary>
