@@ -43,6 +43,7 @@ Public Class classPlateDodaci
             ' still used.
             If Not String.IsNullOrWhiteSpace(sErrOutput) Then WarningMessage(sErrOutput)
         Catch ex As Exception
+            dc.Abort()
             GlobalServiceMessage("classObracunPlata-PopulateGridSifraranika", ex.ToString())
         End Try
 
@@ -74,6 +75,7 @@ Public Class classPlateDodaci
                 WarningMessage(sErrOutput)
             End If
         Catch ex As Exception
+            dc.Abort()
             GlobalServiceMessage("classObracunPlata-SnimiSifrara", ex.ToString())
         End Try
 
@@ -111,6 +113,7 @@ Public Class classPlateDodaci
                 RetVal = True
             End If
         Catch ex As Exception
+            dc.Abort()
             GlobalServiceMessage("classObracunPlata-BrisiIzSifrar", ex.ToString())
         End Try
         Return RetVal
@@ -146,6 +149,7 @@ Public Class classPlateDodaci
             End If
         Catch ex As Exception
             RetVal = False
+            dc.Abort()
             GlobalServiceMessage("classObracunPlata-Nakanadasvima", ex.ToString())
         End Try
 
@@ -176,6 +180,7 @@ Public Class classPlateDodaci
             End If
         Catch ex As Exception
             RetVal = False
+            dc.Abort()
             GlobalServiceMessage("classObracunPlata-DodajOsnovicuSvimRadnicima", ex.ToString())
         End Try
 
