@@ -50,6 +50,7 @@ Public Class classPlateKrediti
             ' Error text is shown as a warning, but the returned table is still used.
             If Not String.IsNullOrWhiteSpace(sErrOutput) Then WarningMessage(sErrOutput)
         Catch ex As Exception
+            dc.Abort()
             GlobalServiceMessage("classObracunPlata-PopulateGridSif", ex.ToString())
         End Try
 
@@ -81,6 +82,7 @@ Public Class classPlateKrediti
                 WarningMessage(sErrOutput)
             End If
         Catch ex As Exception
+            dc.Abort()
             GlobalServiceMessage("classObracunPlata-SnimiKrediti", ex.ToString())
         End Try
 
@@ -116,6 +118,7 @@ Public Class classPlateKrediti
                 RetVal = True
             End If
         Catch ex As Exception
+            dc.Abort()
             GlobalServiceMessage("classObracunPlata-KreditiBrisi", ex.ToString())
         End Try
         Return RetVal
