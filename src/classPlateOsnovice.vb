@@ -45,6 +45,7 @@ Public Class classPlateOsnovice
                 Next
             End If
         Catch ex As Exception
+            CPC.Abort()
             GlobalServiceMessage("classObracunPlata-PopulateGridSifraranik", ex.ToString)
         End Try
 
@@ -72,6 +73,7 @@ Public Class classPlateOsnovice
                 WarningMessage(xMessage)
             End If
         Catch ex As Exception
+            CPC.Abort()
             GlobalServiceMessage("classObracunPlata-SnimiSifraranik", ex.ToString)
         End Try
 
