@@ -286,8 +286,10 @@ Public Class classPlateSTA
                 WarningMessage(xMessage)
             End If
         Catch wex As System.Net.WebException
+            CPC.Abort()
             GlobalServiceMessage("classObracunPlata-LoadSta", wex.ToString)
         Catch ex As Exception
+            CPC.Abort()
             WarningMessage(xMessage & " " & ex.ToString)
         End Try
 
@@ -315,6 +317,7 @@ Public Class classPlateSTA
             End If
         Catch ex As Exception
             retVal = False
+            CPC.Abort()
             GlobalServiceMessage("classObracunPlata-SnimiStavku", ex.ToString)
         End Try
 
@@ -341,6 +344,7 @@ Public Class classPlateSTA
                 WarningMessage(xMessage)
             End If
         Catch ex As Exception
+            CPC.Abort()
             GlobalServiceMessage("classObracunPlata-PopulateLookup", ex.ToString)
         End Try
         Return xDS
@@ -366,6 +370,7 @@ Public Class classPlateSTA
 
         Catch ex As Exception
             BrisiStavku = False
+            CPC.Abort()
             GlobalServiceMessage("classObracunPlata-BrisiStavku", ex.ToString)
         End Try
 
@@ -389,6 +394,7 @@ Public Class classPlateSTA
             End If
 
         Catch ex As Exception
+            CPC.Abort()
             GlobalServiceMessage("classObracunPlata-BrisiMultiStavke", ex.ToString)
         End Try
 
@@ -429,9 +435,11 @@ Public Class classPlateSTA
 
         Catch ex As System.Net.WebException
             xDT = Nothing
+            CPC.Abort()
             GlobalServiceMessage("classObracunPlata-PopulateGrid", ex.ToString)
         Catch ex As Exception
             xDT = Nothing
+            CPC.Abort()
             GlobalServiceMessage("classObracunPlata-PopulateGrid2", ex.ToString)
         End Try
 
@@ -454,8 +462,8 @@ Public Class classPlateSTA
             xPROP = xPropertyInfo.Name.Substring(3)
             For Each DC As DataColumn In dRow.Table.Columns
                 ' Columns are matched to property names regardless of case.
-                If DC.ColumnName.ToLower = xPROP.ToLower Then
-                    dRow.Item(xPROP) = xPropertyInfo.GetValue(TrenutnaInstanca, Nothing)
+                If DC.ColumnName.ToLower = xPROP.ToLower OrElse DC.ColumnName.ToLower = "p" & xPROP.ToLower Then
+                    dRow.Item(DC.ColumnName) = xPropertyInfo.GetValue(TrenutnaInstanca, Nothing)
                 End If
             Next
         Next
@@ -477,8 +485,8 @@ Public Class classPlateSTA
         For Each xPropertyInfo As PropertyInfo In PropertyInfoCollection
             xPROP = xPropertyInfo.Name.Substring(3)
             For Each DC As DataColumn In dRow.Table.Columns
-                If DC.ColumnName.ToLower = xPROP.ToLower Then
-                    dRow.Item(xPROP) = xPropertyInfo.GetValue(TrenutnaInstanca, Nothing)
+                If DC.ColumnName.ToLower = xPROP.ToLower OrElse DC.ColumnName.ToLower = "p" & xPROP.ToLower Then
+                    dRow.Item(DC.ColumnName) = xPropertyInfo.GetValue(TrenutnaInstanca, Nothing)
                 End If
             Next
         Next
@@ -513,6 +521,7 @@ Public Class classPlateSTA
             End If
         Catch ex As Exception
             retVal = False
+            CPC.Abort()
             GlobalServiceMessage("classObracunPlata-DodajRadnikeServis", ex.ToString)
         End Try
 
