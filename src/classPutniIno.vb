@@ -28,6 +28,7 @@ Public Class classPutniIno
 
         Catch ex As Exception
             sRez = ex.ToString()
+            wsBL.Abort()
         End Try
 
         If sRez <> String.Empty Then
@@ -59,6 +60,7 @@ Public Class classPutniIno
 
         Catch ex As Exception
             sRez = ex.ToString()
+            wsBL.Abort()
         End Try
 
         If sRez <> String.Empty Then
@@ -89,6 +91,7 @@ Public Class classPutniIno
 
         Catch ex As Exception
             sRez = ex.ToString()
+            wsBL.Abort()
         End Try
 
         If sRez <> String.Empty Then
