@@ -28,6 +28,7 @@ Public Class classPutniNalozi
 
         Catch ex As Exception
             sRez = ex.ToString()
+            wsBL.Abort()
         End Try
 
         If sRez <> String.Empty Then
@@ -62,6 +63,7 @@ Public Class classPutniNalozi
 
         Catch ex As Exception
             sRez = ex.ToString()
+            wsBL.Abort()
         End Try
 
         If sRez <> String.Empty Then
@@ -89,8 +91,12 @@ Public Class classPutniNalozi
         Catch ex As Exception
             sRez = ex.ToString()
         Finally
-            ' Close sits in Finally, so it is attempted whether or not the call threw.
-            wsBL.Close()
+            ' Close sits in Finally, so it is attempted whether or not the call threw; a faulted channel is aborted instead.
+            If wsBL.State = System.ServiceModel.CommunicationState.Faulted Then
+                wsBL.Abort()
+            Else
+                wsBL.Close()
+            End If
         End Try
 
         If sRez <> String.Empty Then
