@@ -28,6 +28,7 @@ Public Class classPutniVozila
 
         Catch ex As Exception
             sRez = ex.ToString()
+            wsBL.Abort()
         End Try
 
         ' Empty text means success; anything else, including exception text, is shown as a warning
@@ -61,6 +62,7 @@ Public Class classPutniVozila
 
         Catch ex As Exception
             sRez = ex.ToString()
+            wsBL.Abort()
         End Try
 
         If sRez <> String.Empty Then
@@ -85,8 +87,12 @@ Public Class classPutniVozila
         Catch ex As Exception
             sRez = ex.ToString()
         Finally
-            ' Runs in Finally, so Close is tried after a failed call too.
-            wsBL.Close()
+            ' Runs in Finally, so the client is closed, or aborted when faulted, after a failed call too.
+            If wsBL.State = System.ServiceModel.CommunicationState.Faulted Then
+                wsBL.Abort()
+            Else
+                wsBL.Close()
+            End If
         End Try
 
         If sRez <> String.Empty Then
