@@ -27,6 +27,7 @@ Public Class classPutniVozilaTeretni
             wsBL.Close()
 
         Catch ex As Exception
+            wsBL.Abort()
             sRez = ex.ToString()
         End Try
 
@@ -58,6 +59,7 @@ Public Class classPutniVozilaTeretni
             End If
 
         Catch ex As Exception
+            wsBL.Abort()
             sRez = ex.ToString()
         End Try
 
@@ -84,8 +86,12 @@ Public Class classPutniVozilaTeretni
         Catch ex As Exception
             sRez = ex.ToString()
         Finally
-            ' Close is in Finally and is tried even after the call threw.
-            wsBL.Close()
+            ' Finally closes the client, or aborts it if the call left it faulted.
+            If wsBL.State = System.ServiceModel.CommunicationState.Faulted Then
+                wsBL.Abort()
+            Else
+                wsBL.Close()
+            End If
         End Try
 
         If sRez <> String.Empty Then
