@@ -140,14 +140,15 @@ Public Class classRMAsync : Implements IDisposable
         End Select
 
         Try
-            ' Invoke blocks until the screen's callback returns. An ObjectDisposedException from a
-            ' screen closed mid-load is swallowed, as is every other error here.
+            ' Invoke blocks until the screen's callback returns. A screen closed mid-load has no
+            ' handle left to invoke on, which is swallowed; any other error is reported.
             _clientApp.Invoke(_callClient, New Object() {myDT, String.Empty})
             Threading.Thread.Sleep(1)       ' inače se rita client prije nego prihvati delegata dolje ...
         Catch jkl As ObjectDisposedException
 
+        Catch ex As InvalidOperationException
         Catch ex As Exception
-
+            GlobalServiceMessage(Me.GetType.Name + "-" + System.Reflection.MethodInfo.GetCurrentMethod.Name, ex.ToString)
         End Try
 
     End Sub
