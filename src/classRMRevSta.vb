@@ -314,6 +314,7 @@ Public Class classRMRevSta
 
         Try
             dt = client.LoadSta(gFirmaGUID, StaID, ErrString)
+            If Not String.IsNullOrWhiteSpace(ErrString) Then modPomocneFunkcije.ErrorMessage(ErrString)
             ' The client is closed before the rows are mapped, so an exception during mapping is
             ' reported but leaves WCFsuccess True and does not abort an already closed client.
             client.Close() 'zatvaranje WCF komunikacija servisa 
@@ -426,6 +427,7 @@ Public Class classRMRevSta
 
         Catch ex As Exception
             modPomocneFunkcije.GlobalServiceMessage("classRMRev-PopulateGridSta", ex.ToString())
+            client.Abort()
         End Try
         Return dt
     End Function
