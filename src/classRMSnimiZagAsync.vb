@@ -136,6 +136,7 @@ Public Class classRMSnimiZagAsync
         Catch ex As System.Net.WebException
 
             GlobalWebServiceMessage()
+            sMessage = ex.Message
 
         Catch ex As Exception
             sMessage = ex.ToString
@@ -411,8 +412,12 @@ Public Class classRMSnimiZagAsync
         End If
 
         ' Invoke runs the callback on the form's UI thread and blocks until it returns, so the
-        ' client is closed only afterwards.
-        _clientApp.Invoke(_callClient, oldID, newID, sMessage)
+        ' client is closed only afterwards. A form closed before or during the call gets none.
+        Try
+            _clientApp.Invoke(_callClient, oldID, newID, sMessage)
+        Catch ex As ObjectDisposedException
+        Catch ex As InvalidOperationException
+        End Try
 
         Try
 
