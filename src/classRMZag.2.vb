@@ -236,6 +236,7 @@ Partial Public Class classRMZag
                 End If
             Catch ex As Exception
                 sOdgovor = ex.ToString
+                Return X
             Finally
                 oCmd.Dispose()
             End Try
