@@ -853,8 +853,8 @@ Partial Public Class classRMZag
     ''' <param name="Godina"></param>
     Friend Function DajMiNoviBrojIzdatnice(ByVal SaSkladista As Short, ByVal Godina As Short) As String
         ' This value is returned unchanged when gOnlineOffLine is not 1 or when the service call
-        ' throws. A caller cannot tell that case from a real answer of "000001".
-        Dim rez1 As String = "000001"
+        ' throws. An empty string means no document number was obtained.
+        Dim rez1 As String = String.Empty
 
         If gOnlineOffLine = 1 Then
             ' Get Service reference
@@ -872,8 +872,8 @@ Partial Public Class classRMZag
                 wSVC.Close()
                 success = True
             Catch ex As Exception
-                ' The exception is reported here and not rethrown, so the method still returns the
-                ' default number.
+                ' The exception is reported here and not rethrown, so the method returns an empty
+                ' string.
                 Call GlobalServiceMessage(Me.GetType().Name + "-" + System.Reflection.MethodInfo.GetCurrentMethod().Name, ex.ToString)
             Finally
                 ' success is set only after Close returns. If the call or Close throws, the
