@@ -25,6 +25,7 @@ Class classRefreshTestService
             vMsg = cloudCommonClient.Test(gFirmaGUID)
             cloudCommonClient.Close()
         Catch ex As Exception
+            cloudCommonClient.Abort()
         End Try
         ' Invoke runs the form's handler on the form's own thread and waits for it to finish.
         If Thread.CurrentThread.Name = "Test" Then _clientApp.Invoke(Me._callClientRefresh, vMsg)
