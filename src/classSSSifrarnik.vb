@@ -79,6 +79,7 @@ Public Class classSSSifrarnik
             tab = Nothing
         End Try
 
+        If tab Is Nothing Then Return New DataTable("Stalna")
         Return tab.Tables(0)
     End Function
 
@@ -162,6 +163,7 @@ Public Class classSSSifrarnik
         myRef = CType(resault.AsyncState, CloudSifrarnici.CloudSifrarniciClient)
         Try
             Dim customerID As String = myRef.EndSnimi_Stalna(resault)
+            myRef.Close()
             ' An empty reply means success. A numeric reply is a text resource number for LR; any
             ' other text is shown as it is.
             If Not String.IsNullOrWhiteSpace(customerID) Then
@@ -177,6 +179,9 @@ Public Class classSSSifrarnik
                 WriteCacheXML_Async(cacheStalna, "tblStalnaSredstva", Now)
             End If
         Catch ex As Exception
+            myRef.Abort()
+            GlobalServiceMessage("clasSSIfraranik-SnimiCallBack", ex.ToString)
+            ThreadPool.QueueUserWorkItem(AddressOf QueueStalna, 2)
         End Try
     End Sub
     Friend Shared Function Brisi(ByVal Sifra As String) As Boolean
@@ -189,6 +194,7 @@ Public Class classSSSifrarnik
 
         Try
             Dim Mess As String = myREF.Brisi_Stalna(gFirmaGUID, Sifra)
+            myREF.Close()
             ' An empty reply means deleted. Text starting with "ERROR:" is shown as it is;
             ' otherwise it is a "|"-separated list of resource numbers, e.g. "12|15", shown one
             ' per line between texts 432 and 433.
@@ -220,6 +226,7 @@ Public Class classSSSifrarnik
             End If
         Catch ex As Exception
             retValue = False
+            myREF.Abort()
             GlobalServiceMessage("clasSSIfraranik-Brisi", ex.ToString)
         End Try
         Return retValue
@@ -372,6 +379,7 @@ Public Class classSSSifrarnik
                                                             ServerLastUpdate, OutMsg)
             myREF.Close()
         Catch ex As Exception
+            myREF.Abort()
             OutMsg = ex.ToString
         End Try
         If OutMsg = "" Then
