@@ -13,8 +13,13 @@ Public Class classSSSingle
             client.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudGK")) ' = EndPAdd Update 24.11.2020
 
             Dim sFunctionString As String = String.Empty
-            GetNalogDatum = client.GetNalogDatum_Stalna(gFirmaGUID, _vn, _nalog, Godina, _datum, sFunctionString)
-            client.Close()
+            Try
+                GetNalogDatum = client.GetNalogDatum_Stalna(gFirmaGUID, _vn, _nalog, Godina, _datum, sFunctionString)
+                client.Close()
+            Catch
+                client.Abort()
+                Throw
+            End Try
             If sFunctionString <> String.Empty Then
                 MsgBox(sFunctionString)
             End If
@@ -48,8 +53,13 @@ Public Class classSSSingle
             client.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudGK")) ' = EndPAdd Update 24.11.2020
 
             Dim sFunctionString As String = String.Empty
-            GetZadnjiNalog = client.GetZadnjiNalog_Stalna(gFirmaGUID, vrstaNaloga, gUserGodina, sFunctionString)
-            client.Close()
+            Try
+                GetZadnjiNalog = client.GetZadnjiNalog_Stalna(gFirmaGUID, vrstaNaloga, gUserGodina, sFunctionString)
+                client.Close()
+            Catch
+                client.Abort()
+                Throw
+            End Try
             If sFunctionString <> String.Empty Then
                 MsgBox(sFunctionString)
             End If
@@ -83,8 +93,14 @@ Public Class classSSSingle
             client.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudGK")) ' = EndPAdd Update 24.11.2020
 
             Dim sFunctionString As String = String.Empty
-            Dim novaVrijednost As Boolean = client.ProvjeraDatumaNaloga_Stalna(gFirmaGUID, VN, Nalog, GODINA, kontrolniDatum, sFunctionString)
-            client.Close()
+            Dim novaVrijednost As Boolean
+            Try
+                novaVrijednost = client.ProvjeraDatumaNaloga_Stalna(gFirmaGUID, VN, Nalog, GODINA, kontrolniDatum, sFunctionString)
+                client.Close()
+            Catch
+                client.Abort()
+                Throw
+            End Try
             If sFunctionString <> String.Empty Then
                 MsgBox(sFunctionString)
                 ProvjeraDatumaNaloga = False
@@ -114,8 +130,13 @@ Public Class classSSSingle
             client.ClientCredentials.UserName.Password = gAutoLoginPassword
             client.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudGK")) ' = EndPAdd Update 24.11.2020
 
-            PromjeniDatumNaloga = client.PromjeniDatumNaloga_Stalna(gFirmaGUID, VN, Nalog, GODINA, kontrolniDatum)
-            client.Close()
+            Try
+                PromjeniDatumNaloga = client.PromjeniDatumNaloga_Stalna(gFirmaGUID, VN, Nalog, GODINA, kontrolniDatum)
+                client.Close()
+            Catch
+                client.Abort()
+                Throw
+            End Try
             If PromjeniDatumNaloga <> String.Empty Then
                 MsgBox(PromjeniDatumNaloga)
             End If
@@ -150,8 +171,13 @@ Public Class classSSSingle
             client.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudGK")) ' = EndPAdd Update 24.11.2020
 
             Dim sFunctionString As String = String.Empty
-            LoadStavku = client.LoadStavku_Stalna(gFirmaGUID, stavkaID, sFunctionString)
-            client.Close()
+            Try
+                LoadStavku = client.LoadStavku_Stalna(gFirmaGUID, stavkaID, sFunctionString)
+                client.Close()
+            Catch
+                client.Abort()
+                Throw
+            End Try
             If sFunctionString <> String.Empty Then
                 MsgBox(sFunctionString)
             End If
@@ -224,8 +250,9 @@ Public Class classSSSingle
             ' newID identifies the grid row and novaVrijednost is its ID from the service. A
             ' non-empty sFunctionString signals failure.
             Dim novaVrijednost As Integer = WCFDelegat.EndSnimiStavku_Stalna(resault, newID, sFunctionString)
+            WCFDelegat.Close()
 
-
+            Dim posao As New Action(Sub()
             If Not String.IsNullOrWhiteSpace(sFunctionString) Then
                 ' A numeric message is a text code resolved through LR. Any other message is shown
                 ' as it is.
@@ -243,7 +270,10 @@ Public Class classSSSingle
                 ' change.
                 rowToUpdate.AcceptChanges()
             End If
+                                            End Sub)
+            If fSSDnevni.GCC.IsHandleCreated Then fSSDnevni.GCC.Invoke(posao) Else posao()
         Catch ex As System.Exception
+            WCFDelegat.Abort()
             GlobalServiceMessage("classGKSingle-snimicallback", ex.ToString)
         End Try
     End Sub
