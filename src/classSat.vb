@@ -69,7 +69,12 @@ Public Class classSat
                     _clientApp.Invoke(_callClientSat, Message, Message2)
             End Select
         Catch ex As Exception
-
+            ' A closed client form stops the clock; leaving enabled set keeps the Finally block in
+            ' PokreniSat from restarting the timer. Any other failure is tried again on the next tick.
+            If _clientApp.IsDisposed Then
+                ts.tmr.Change(Timeout.Infinite, Timeout.Infinite)
+                ts.enabled = True
+            End If
         End Try
         Threading.Thread.Sleep(1)
     End Sub
