@@ -584,17 +584,17 @@ Public Class classServisiVozila
 
         Try
             RET = Client.Nalozi_PopulateGrid_Sta(gFirmaGUID, ZagID)
+            Client.Close()
 
             ' VRSTASERVISA is overwritten in place with text. The column delivered by the service
             ' must accept a string, and the numeric value is no longer available to callers.
             For i As Integer = 0 To RET.Tables(0).Rows.Count - 1
-                RET.Tables(0).Rows(i).Item("VRSTASERVISA") = GetVrstaServisaNaziv(RET.Tables(0).Rows(i).Item("VRSTASERVISA"))
+                RET.Tables(0).Rows(i).Item("VRSTASERVISA") = GetVrstaServisaNaziv(NullToNula(RET.Tables(0).Rows(i).Item("VRSTASERVISA")))
             Next
 
             ' Must come after the loop. Without it every row stays marked Modified, and a later
             ' GetChanges or save would treat the display text as user edits.
             RET.AcceptChanges()
-            Client.Close()
         Catch ex As net.WebException
             GlobalServiceMessage("Nalozi_PopulateGrid_Sta:", ex.ToString)
         Catch ex As Exception
