@@ -63,6 +63,7 @@ Public Class classSnimiGKDnevni
          End If
 
       Catch ex As Exception
+         WcfClient.Abort()
          GlobalServiceMessage("classGKSingle-SnimiStavku", ex.ToString)
       End Try
 
@@ -88,6 +89,7 @@ Public Class classSnimiGKDnevni
          Result = WcfClient.SnimiStavku(gFirmaGUID, _IsNew, _DSS, pID, sMessage)
          WcfClient.Close()
       Catch ex As Exception
+         WcfClient.Abort()
          GlobalServiceMessage("classGKSingle-SniniStavkuSync", ex.ToString)
       End Try
 
