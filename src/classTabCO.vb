@@ -89,7 +89,7 @@ Public Class classTabCO
             ' The request body is written before GetResponse, so the POST goes out with the
             ' serialized credentials.
             uspjehPrijava = KopirajNaServer(tijeloZahtjeva, request.GetRequestStream())
-            uspjehPrijava = True
+            If Not uspjehPrijava Then poruka = "Ne može se izvršiti prijava na TabCO Server!"
 
         Catch ex As Exception
             uspjehPrijava = False
