@@ -113,12 +113,14 @@ Public Class classTarife
             Else
                 drow.AcceptChanges()
             End If
+            Return True
 
         Catch ex As Exception
             ' The call never started, so pending edits to an existing row are undone. A new row
             ' was not added yet.
             If Not isNew Then drow.RejectChanges()
             GlobalServiceMessage("classTarife-Snimi", ex.ToString)
+            Return False
         End Try
     End Function
 
@@ -147,6 +149,7 @@ Public Class classTarife
 
         Catch ex As Exception
             ' When the call fails, mode 0 reloads the disk file before syncing again.
+            ws.Abort()
             ThreadPool.QueueUserWorkItem(AddressOf QueueTarife, 0)
             GlobalServiceMessage("classTarife-SnimiEnd", ex.ToString)
         End Try
@@ -159,8 +162,9 @@ Public Class classTarife
     Friend Shared Function GetTarifaPosto(ByVal Tarifa As String) As Decimal
         GetTarifaPosto = 0
         If cacheTarife IsNot Nothing AndAlso cacheTarife.Rows.Count > 0 Then
-            Dim cellobject As Object = cacheTarife.Rows.Find(Tarifa)("TAR_POSTO")
-            If cellobject IsNot Nothing Then
+            Dim foundRow As DataRow = cacheTarife.Rows.Find(Tarifa)
+            Dim cellobject As Object = If(foundRow Is Nothing, Nothing, foundRow("TAR_POSTO"))
+            If cellobject IsNot Nothing AndAlso Not IsDBNull(cellobject) Then
                 GetTarifaPosto = CDec(cellobject.ToString)
             End If
         End If
@@ -246,6 +250,7 @@ Public Class classTarife
             ' changed.
             syncSkipped = True
         Catch ex As Exception
+            ws.Abort()
             result = " ws.Refresh - " & ex.Message
         End Try
 
