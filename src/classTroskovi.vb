@@ -35,17 +35,20 @@ Public Class classTroskovi
 
         Dim ac As New AsyncCallback(AddressOf SnimiCallBack)
         Try
-            ws.BeginSnimi_Troskovi(gFirmaGUID, isNew, Drow_DS(drow), ac, ws)
             If isNew Then
                 ' A new row enters the cache under a temporary TRO_ID. The callback replaces it
                 ' with the server's ID.
                 cacheTroskovi.Rows.Add(drow)
-            Else
+            End If
+            ws.BeginSnimi_Troskovi(gFirmaGUID, isNew, Drow_DS(drow), ac, ws)
+            If Not isNew Then
                 drow.AcceptChanges()
             End If
         Catch ex As Exception
             nRet = False
+            ws.Abort()
             If Not isNew Then drow.RejectChanges()
+            If isNew AndAlso drow.RowState <> DataRowState.Detached Then cacheTroskovi.Rows.Remove(drow)
             GlobalServiceMessage("classTroskovi-Snimi", ex.ToString)
         End Try
 
@@ -71,7 +74,7 @@ Public Class classTroskovi
                 Else
                     ErrorMessage(result)
                 End If
-                ThreadPool.QueueUserWorkItem(AddressOf QueueTroskovi, 2)
+                ThreadPool.QueueUserWorkItem(AddressOf QueueTroskovi, 1)
             Else
                 cacheTroskovi.Rows.Find(tempID)("TRO_ID") = newID
                 ' Accepting changes keeps the key change from counting as a pending edit.
@@ -131,6 +134,7 @@ Public Class classTroskovi
 
         Catch ex As Exception
             nRet = False
+            ws.Abort()
             GlobalServiceMessage("classTroskovi-Brisi", ex.ToString)
         End Try
 
@@ -201,6 +205,7 @@ Public Class classTroskovi
             buffer = ws.Refresh_Troskovi(gFirmaGUID, tLastDate, cacheTroskovi_Tip, CheckSumCreate, MasterDataTime, result)
             ws.Close()
         Catch ex As Exception
+            ws.Abort()
             result = ex.Message
         End Try
 
