@@ -431,6 +431,7 @@ Public Class classUser
             errOut = 4
             strProblem = String.Empty
         End Try
+        If xws.State <> System.ServiceModel.CommunicationState.Closed Then xws.Abort()
 
         If Not String.IsNullOrWhiteSpace(strProblem) Then
             If strProblem = "1" Then ' Korisnik ne postoji
@@ -598,10 +599,14 @@ Public Class classUser
         Catch ex As Exception
             dtTrenutniSQLDateTime = Now
         End Try
-        Folder_Structure()
-        IO.File.WriteAllText(strFileUser, settingsXMLEncr)
-        System.Threading.Thread.Sleep(1)
-        System.IO.File.SetLastWriteTime(strFileUser, dtTrenutniSQLDateTime)
+        Try
+            Folder_Structure()
+            IO.File.WriteAllText(strFileUser, settingsXMLEncr)
+            System.Threading.Thread.Sleep(1)
+            System.IO.File.SetLastWriteTime(strFileUser, dtTrenutniSQLDateTime)
+        Catch ex As Exception
+            GlobalServiceMessage("classUser-XMLUserSave", ex.ToString)
+        End Try
 
     End Sub
 
@@ -634,6 +639,7 @@ Public Class classUser
             errOut = 4
             strProblem = String.Empty
         End Try
+        If xws.State <> System.ServiceModel.CommunicationState.Closed Then xws.Abort()
 
         If Not String.IsNullOrWhiteSpace(strProblem) Then
             If strProblem = "1" Then ' Korisnik ne postoji
