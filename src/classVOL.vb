@@ -70,6 +70,7 @@ Public Class classVOL
             ' table.
             oTable.PrimaryKey = New DataColumn() {oTable.Columns("VZ_ID")}
         Catch ex As Exception
+            oSolreRelServiceClient.Abort()
             oTable = Nothing
             GlobalServiceMessage("classVOL-PopulateGridZag", ex.ToString)
         End Try
