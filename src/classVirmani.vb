@@ -30,7 +30,7 @@ Public Class classVirmani
             sProvjera = ex.ToString
             Brisi = False
         Finally
-            blEntity.Close()
+            If blEntity.State = System.ServiceModel.CommunicationState.Faulted Then blEntity.Abort() Else blEntity.Close()
         End Try
     End Function
 
@@ -56,8 +56,9 @@ Public Class classVirmani
             End If
         Catch ex As Exception
             GlobalServiceMessage("classVirmani-BrisiGrupuPoTipu", ex.ToString)
+            BrisiGrupuPoTipu = False
         Finally
-            blEntity.Close()
+            If blEntity.State = System.ServiceModel.CommunicationState.Faulted Then blEntity.Abort() Else blEntity.Close()
         End Try
     End Function
 
@@ -85,6 +86,7 @@ Public Class classVirmani
             bOK = True
         Catch ex As Exception
             sError = ex.ToString
+            GlobalServiceMessage("classVirmani-Snimi", sError)
         Finally
             ' Close runs inside the Try, so bOK stays False when either the call or the Close
             ' throws. In that case the channel is aborted instead of being closed again.
@@ -159,8 +161,9 @@ Public Class classVirmani
             End If
         Catch ex As Exception
             sError = ex.ToString
+            GlobalServiceMessage("classVirmani-PopulateGrid", sError)
         Finally
-            blEntity.Close()
+            If blEntity.State = System.ServiceModel.CommunicationState.Faulted Then blEntity.Abort() Else blEntity.Close()
         End Try
     End Function
 
@@ -183,6 +186,7 @@ Public Class classVirmani
             End If
         Catch ex As Exception
             WarningMessage(ex.ToString)
+            blEntity.Abort()
         End Try
     End Function
 
@@ -232,6 +236,7 @@ Public Class classVirmani
             End If
         Catch ex As Exception
             WarningMessage(ex.ToString)
+            blEntity.Abort()
         End Try
     End Function
 
@@ -254,6 +259,7 @@ Public Class classVirmani
             End If
         Catch ex As Exception
             GlobalServiceMessage("classVirmani-ExportCSV", ex.ToString)
+            blEntity.Abort()
         End Try
     End Function
 
@@ -272,6 +278,7 @@ Public Class classVirmani
             End If
         Catch ex As Exception
             GlobalServiceMessage("classVirmani-ExportCSV", ex.ToString)
+            blEntity.Abort()
         End Try
     End Function
     Friend Shared Function Export_XML(bJavni As Boolean) As Byte()
@@ -289,6 +296,7 @@ Public Class classVirmani
             End If
         Catch ex As Exception
             GlobalServiceMessage("classVirmani-ExportXML", ex.ToString)
+            blEntity.Abort()
         End Try
     End Function
 
@@ -309,6 +317,7 @@ Public Class classVirmani
             End If
         Catch ex As Exception
             GlobalServiceMessage("classVirmani-ExportXML", ex.ToString)
+            blEntity.Abort()
         End Try
     End Function
 
@@ -328,6 +337,7 @@ Public Class classVirmani
             End If
         Catch ex As Exception
             GlobalServiceMessage("classVirmani-ExportRBB", ex.ToString)
+            blEntity.Abort()
         End Try
     End Function
 
@@ -350,6 +360,7 @@ Public Class classVirmani
             End If
         Catch ex As Exception
             GlobalServiceMessage("classVirmani-ExportHypo", ex.ToString)
+            blEntity.Abort()
         End Try
     End Function
 
@@ -368,6 +379,7 @@ Public Class classVirmani
             End If
         Catch ex As Exception
             GlobalServiceMessage("classVirmani-ExportIntesa", ex.ToString)
+            blEntity.Abort()
         End Try
     End Function
 
@@ -387,6 +399,7 @@ Public Class classVirmani
             End If
         Catch ex As Exception
             GlobalServiceMessage("classVirmani-ExportTKDIS", ex.ToString)
+            blEntity.Abort()
         End Try
     End Function
 
@@ -405,6 +418,7 @@ Public Class classVirmani
             End If
         Catch ex As Exception
             GlobalServiceMessage("classVirmani-Export_UniCredit", ex.ToString)
+            blEntity.Abort()
         End Try
     End Function
 
@@ -421,6 +435,7 @@ Public Class classVirmani
             blEntity.Close()
         Catch ex As Exception
             GlobalServiceMessage("classVirmani-Export_Unicredit_eExport", ex.ToString)
+            blEntity.Abort()
         End Try
     End Function
 
@@ -439,6 +454,7 @@ Public Class classVirmani
             End If
         Catch ex As Exception
             GlobalServiceMessage("classVirmani-ExportSberbank", ex.ToString)
+            blEntity.Abort()
         End Try
     End Function
 
@@ -455,6 +471,7 @@ Public Class classVirmani
             blEntity.Close()
         Catch ex As Exception
             GlobalServiceMessage("classVirmani-ExportUnion", ex.ToString)
+            blEntity.Abort()
         End Try
     End Function
 
@@ -473,6 +490,7 @@ Public Class classVirmani
             End If
         Catch ex As Exception
             GlobalServiceMessage("classVirmani-SELRENEX", ex.ToString)
+            blEntity.Abort()
         End Try
     End Function
 
@@ -491,6 +509,7 @@ Public Class classVirmani
             End If
         Catch ex As Exception
             GlobalServiceMessage("classVirmani-ProCreditPlace", ex.ToString)
+            blEntity.Abort()
         End Try
     End Function
 
@@ -509,6 +528,7 @@ Public Class classVirmani
             End If
         Catch ex As Exception
             GlobalServiceMessage("classVirmani-ProCreditPUZ", ex.ToString)
+            blEntity.Abort()
         End Try
     End Function
 
@@ -527,6 +547,7 @@ Public Class classVirmani
             End If
         Catch ex As Exception
             GlobalServiceMessage("classVirmani-SELRENEX", ex.ToString)
+            blEntity.Abort()
         End Try
     End Function
 
@@ -546,6 +567,7 @@ Public Class classVirmani
             End If
         Catch ex As Exception
             GlobalServiceMessage("classVirmani-MFBanka", ex.ToString)
+            blEntity.Abort()
         End Try
     End Function
 
@@ -565,6 +587,7 @@ Public Class classVirmani
             End If
         Catch ex As Exception
             GlobalServiceMessage("classVirmani-MojaBanka", ex.ToString)
+            blEntity.Abort()
         End Try
     End Function
 
