@@ -23,6 +23,7 @@ Public Class classVrstaIzvedbe
             rVal = Client.VrstaIzvedbe_PopulateGrid(gFirmaGUID, greska)
             Client.Close()
             success = True
+            If greska <> "" Then GlobalServiceMessage("classVrstaIzvedbe_PopulateGrid", greska)
         Catch ex As Exception
             GlobalServiceMessage("classVrstaIzvedbe_PopulateGrid", ex.ToString)
         Finally
