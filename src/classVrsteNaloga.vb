@@ -15,6 +15,7 @@ Public Class classVrsteNaloga
     Public Shared cacheVrsteNaloga_ExpireInDays As Integer = 2
     Public Shared cacheVrsteNaloga_Tip As Integer = 0
     Public Shared cacheVrsteNaloga_IdleMinutes As Integer = 1
+    Private Shared ReadOnly cacheVrsteNaloga_Lock As New Object
 
 #End Region
 
@@ -36,8 +37,10 @@ Public Class classVrsteNaloga
             Else
                 drow.AcceptChanges()
             End If
+            Snimi = True
         Catch ex As Exception
             Snimi = False
+            myService.Abort()
             ' Undoes the pending edit on the row when the call could not be started.
             If Not isNew Then drow.RejectChanges()
             GlobalServiceMessage("classVrsteNaloga-Snimi", ex.ToString)
@@ -61,18 +64,18 @@ Public Class classVrsteNaloga
                 Else
                     ErrorMessage(result)
                 End If
-                ' Tip 2 pulls server changes and deletions so the optimistic cache edit is
+                ' Tip 1 reloads the whole table from the server so the optimistic cache edit is
                 ' reverted.
-                ThreadPool.QueueUserWorkItem(AddressOf QueueVrsteNaloga, 2)
+                ThreadPool.QueueUserWorkItem(AddressOf QueueVrsteNaloga, 1)
             Else
                 WriteCacheXML_Async(cacheVrsteNaloga, "tblVrsteNaloga", Now)
             End If
         Catch ex As Exception
+            myService.Abort()
             ' Tip 0 reloads the cache from disk and then refreshes it from the server.
             ThreadPool.QueueUserWorkItem(AddressOf QueueVrsteNaloga, 0)
             GlobalServiceMessage("classVrsteNaloga-SnimiEnd", ex.ToString)
         End Try
-        myService.Close()
 
     End Sub
 
@@ -117,9 +120,11 @@ Public Class classVrsteNaloga
             End If
         Catch WebEx As Net.WebException
             Brisi = False
+            myService.Abort()
             GlobalWebServiceMessage()
         Catch ex As Exception
             Brisi = False
+            myService.Abort()
             GlobalServiceMessage("classVrsteNaloga-Brisi", ex.ToString)
         End Try
 
@@ -244,6 +249,7 @@ Public Class classVrsteNaloga
 
         Dim iRows As Integer = 0
         Dim Changed As Boolean = False
+        SyncLock cacheVrsteNaloga_Lock
         cacheVrsteNaloga_Tip = Tip
 
         If cacheVrsteNaloga_Tip = 0 Then
@@ -279,6 +285,7 @@ Public Class classVrsteNaloga
             resultbyte = myService.Refresh_VrsteNaloga(gFirmaGUID, d, cacheVrsteNaloga_Tip, cacheStart, result)
             myService.Close()
         Catch ex As Exception
+            myService.Abort()
             ' A non-empty result skips all updates below, so the cache keeps its current contents.
             result = " ws.Refresh - " & ex.Message
         End Try
@@ -356,6 +363,7 @@ Public Class classVrsteNaloga
             End If
             ds.Dispose()
         End If
+        End SyncLock
 
     End Sub
 
