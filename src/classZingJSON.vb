@@ -385,6 +385,8 @@ Public Class GetTransactionOdgovor
 End Class
 
 
+<Serializable>
+<DataContractAttribute()>
 Public Class GetTransationLista
     <DataMemberAttribute(Order:=1)> Friend ID As Long
     <DataMemberAttribute(Order:=2)> Friend PaymentOrderID As Long
