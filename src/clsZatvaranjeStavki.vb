@@ -127,6 +127,7 @@ Public Class clsZatvaranjeStavki
             ZaklClient.Close()
             If Not String.IsNullOrWhiteSpace(sMsgW) Then WarningMessage(sMsgW)
         Catch ex As Exception
+            ZaklClient.Abort()
             GlobalServiceMessage("clsZatvaranjeStavki-ZatvRacunaKupDob", ex.ToString)
         End Try
 
@@ -274,11 +275,14 @@ Public Class clsZatvaranjeStavki
         Try
 
 
-            ' Only starts the update and does not wait for it. The Catch covers only errors raised
-            ' while starting it. The caller continues before the service has stored the link.
-            ZaklClient.GK_Rucno_Update_VezniAsync(modConstants.gFirmaGUID, GKM_ID, VezniID)
+            ' Waits for the update. The Catch covers errors raised by the service, and the caller
+            ' continues only after the service has stored the link.
+            ZaklClient.GK_Rucno_Update_Vezni(modConstants.gFirmaGUID, GKM_ID, VezniID)
+
+            ZaklClient.Close()
 
         Catch ex As Exception
+            ZaklClient.Abort()
             GlobalServiceMessage("clsZatvaranjeStavki-UpdateVezni", ex.ToString)
         End Try
 
@@ -324,10 +328,12 @@ Public Class clsZatvaranjeStavki
         ZaklClient.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudGK"))
 
         Try
-            ' Started without waiting, as in UpdateVezni. A grid reloaded right after may still
-            ' show the old link.
-            ZaklClient.GK_RazduziVezniAsync(modConstants.gFirmaGUID, GKM_ID, VezniID)
+            ' Waits for the service, as in UpdateVezni. A grid reloaded right after shows the
+            ' removed link.
+            ZaklClient.GK_RazduziVezni(modConstants.gFirmaGUID, GKM_ID, VezniID)
+            ZaklClient.Close()
         Catch ex As Exception
+            ZaklClient.Abort()
             GlobalServiceMessage("clsZatvaranjeStavki-RazduziVezni", ex.ToString)
         End Try
 
