@@ -515,13 +515,15 @@ Friend Class classTemplAsync : Implements IDisposable
         Dim myDT As DataTable = classSCHZag.PopulateGridZagSch(Skladiste, Sifra)
         Dim sPoruka As String = String.Empty
         Try
-            ' An ObjectDisposedException here means the form was closed before loading finished,
-            ' and it is ignored. The message passed back is always empty.
+            ' An ObjectDisposedException or InvalidOperationException here means the form was
+            ' closed before loading finished, and it is ignored; any other error is reported. The
+            ' message passed back is always empty.
             _clientApp.Invoke(_callClient, New Object() {myDT, sPoruka})
             System.Threading.Thread.Sleep(1)
         Catch eOD As ObjectDisposedException
+        Catch eIO As InvalidOperationException
         Catch ex As Exception
-
+            GlobalServiceMessage("classTemplAsync-PopulateGridZaglavlja", ex.ToString)
         End Try
     End Sub
 
