@@ -90,7 +90,7 @@ Module modConstants
     Friend Const gConnType = True
     Friend Const gSRV = "sqlserver.example"
     Friend Const gLogin = "sa"
-    Friend Const gPWD = "SQL_PASSWORD_PLACEHOLDER"
+    Friend ReadOnly gPWD As String = If(Environment.GetEnvironmentVariable("LINEWIN_SQL_PASSWORD"), String.Empty)
     Friend Const gSecur = False
     Friend Const gRegName = "LineWin"
     ''' <summary>
@@ -98,7 +98,7 @@ Module modConstants
     ''' </summary>
     Friend Const gRegistryName = "Software\lorneTra\LineWin"
     Friend Const AUTH_USERNAME As String = "lornetra"
-    Friend Const AUTH_PASSWORD As String = "AUTH_PASSWORD_PLACEHOLDER"
+    Friend ReadOnly AUTH_PASSWORD As String = If(Environment.GetEnvironmentVariable("LINEWIN_AUTH_PASSWORD"), String.Empty)
     Friend Const Firma4B As String = "4b21cb55e8c3488c8fe8cce76fc15e93"
     ''' <summary>
     ''' Both URIs end in "/", so a relative page path can be appended without adding a separator.
