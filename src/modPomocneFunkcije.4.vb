@@ -201,9 +201,9 @@ Partial Module modPomocneFunkcije
 
         csv = strHead & vbCrLf & vSB.ToString
 
-        ' Encoding.Unicode is UTF-16 little-endian. GetBytes adds no byte order mark, so each
-        ' character takes at least two bytes with no signature in front.
-        bytCSV = System.Text.Encoding.Unicode.GetBytes(csv)
+        ' Encoding.Unicode is UTF-16 little-endian. GetBytes adds no byte order mark, so a U+FEFF
+        ' character is put in front to write one, and each character takes at least two bytes.
+        bytCSV = System.Text.Encoding.Unicode.GetBytes(ChrW(&HFEFF) & csv)
         Dim newsaveFileDialog1 As New SaveFileDialog()
         newsaveFileDialog1.Title = "Save CSV File"
         newsaveFileDialog1.FilterIndex = 0
@@ -379,13 +379,10 @@ Partial Module modPomocneFunkcije
             ' The shared price cache is emptied before the read, so it stays empty even if Fill
             ' throws.
             classCjenovnik.cacheSkladCijene.Rows.Clear()
-            Using myadpter As New System.Data.OleDb.OleDbDataAdapter("select * from [CijeneData.csv]", Connstr)
+            Using myadpter As New System.Data.OleDb.OleDbDataAdapter("select * from [" & FNameForCSV & "]", Connstr)
                 myadpter.Fill(Dt)
             End Using
 
-            For pi = 0 To Dt.Rows.Count - 1
-                MsgBox(Dt.Rows(pi)(pj))
-            Next
 
 
             Import_CSV_DT = Dt
@@ -525,7 +522,7 @@ Partial Module modPomocneFunkcije
 
     ''' <summary>
     ''' Writes an array with one object per row. Every value is written as a quoted string, using
-    ''' the value's ToString, so a DBNull becomes "" and a number like 12 becomes "12".
+    ''' the value's ToString escaped by JSON_F, so a DBNull becomes "" and a number like 12 becomes "12".
     ''' </summary>
     Public Sub Export_DT_JSON(ByVal table As DataTable, Optional ByVal DefaultFileNameWithoutExtension As String = "Export")
         Dim strJSON As New StringBuilder
@@ -543,9 +540,9 @@ Partial Module modPomocneFunkcije
                     ' The comma goes after every column except the last, so each object has no
                     ' trailing comma. A table with no columns gives {} per row.
                     If col < table.Columns.Count - 1 Then
-                        strJSON.Append(Chr(34) & table.Columns(col).ColumnName.ToString() & Chr(34) & ":" & Chr(34) & table.Rows(rows)(col).ToString() & Chr(34) & ",")
+                        strJSON.Append(Chr(34) & table.Columns(col).ColumnName.ToString() & Chr(34) & ":" & Chr(34) & JSON_F(table.Rows(rows)(col), "System.String") & Chr(34) & ",")
                     ElseIf col = table.Columns.Count - 1 Then
-                        strJSON.Append(Chr(34) & table.Columns(col).ColumnName.ToString() & Chr(34) & ":" & Chr(34) & table.Rows(rows)(col).ToString() & Chr(34))
+                        strJSON.Append(Chr(34) & table.Columns(col).ColumnName.ToString() & Chr(34) & ":" & Chr(34) & JSON_F(table.Rows(rows)(col), "System.String") & Chr(34))
                     End If
                 Next
                 ' Only the last object is closed without a comma, which keeps the array valid. Two
