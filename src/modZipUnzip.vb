@@ -169,48 +169,54 @@ Module modZipUnzip
 
         Dim fsz As System.IO.FileStream = New System.IO.FileStream(tempPath, System.IO.FileMode.Open)
         Dim zipfile As ZipInputStream = New ZipInputStream(fsz)
-        Dim zfile As ZipEntry
-        zfile = zipfile.GetNextEntry
-        While Not (zfile Is Nothing)
-            Dim s As String
-            s = System.IO.Path.GetFileName(zfile.Name)
+        Try
+            Dim zfile As ZipEntry
+            zfile = zipfile.GetNextEntry
+            While Not (zfile Is Nothing)
+                Dim s As String
+                s = System.IO.Path.GetFileName(zfile.Name)
 
-            Dim out_ext As String = System.IO.Path.GetExtension(s).Replace(".", "")
-            StHDD = gMyDocFolder & s
+                Dim out_ext As String = System.IO.Path.GetExtension(s).Replace(".", "")
+                StHDD = gMyDocFolder & s
 
-            Try
-                If System.IO.File.Exists(StHDD) Then
-                    System.IO.File.SetAttributes(StHDD, FileAttributes.Normal)
-                    System.IO.File.Delete(StHDD)
-                End If
-            Catch ex As Exception
-                ' When the old file cannot be deleted, a GUID suffix gives File.Create a new path
-                ' instead of the locked one.
-                StHDD = StHDD & Guid.NewGuid().ToString & ".xml"
                 Try
                     If System.IO.File.Exists(StHDD) Then
                         System.IO.File.SetAttributes(StHDD, FileAttributes.Normal)
                         System.IO.File.Delete(StHDD)
                     End If
-                Catch ex1 As Exception
+                Catch ex As Exception
+                    ' When the old file cannot be deleted, a GUID suffix gives File.Create a new path
+                    ' instead of the locked one.
+                    StHDD = StHDD & Guid.NewGuid().ToString & ".xml"
+                    Try
+                        If System.IO.File.Exists(StHDD) Then
+                            System.IO.File.SetAttributes(StHDD, FileAttributes.Normal)
+                            System.IO.File.Delete(StHDD)
+                        End If
+                    Catch ex1 As Exception
 
+                    End Try
                 End Try
-            End Try
-            fs = System.IO.File.Create(StHDD)
-            read = zipfile.Read(buffer, 0, buffer.Length)
-            Do While (read > 0)
-                fs.Write(buffer, 0, read)
-                read = zipfile.Read(buffer, 0, buffer.Length)
-            Loop
-            fs.Flush()
-            fs.Close()
-            zfile = zipfile.GetNextEntry
-        End While
-        zipfile.Close()
-        zipfile.Dispose()
+                fs = System.IO.File.Create(StHDD)
+                Try
+                    read = zipfile.Read(buffer, 0, buffer.Length)
+                    Do While (read > 0)
+                        fs.Write(buffer, 0, read)
+                        read = zipfile.Read(buffer, 0, buffer.Length)
+                    Loop
+                Finally
+                    fs.Flush()
+                    fs.Close()
+                End Try
+                zfile = zipfile.GetNextEntry
+            End While
+        Finally
+            zipfile.Close()
+            zipfile.Dispose()
+        End Try
         ' StHDD names only the last entry written, so with several entries only the last one is
-        ' loaded.
-        DS.ReadXml(StHDD)
+        ' loaded; with none, DS stays empty.
+        If StHDD <> "" Then DS.ReadXml(StHDD)
 
         Try
             If System.IO.File.Exists(StHDD) Then
@@ -483,7 +489,7 @@ Module modZipUnzip
 
             ' Only these names are stamped in the user's subfolder. Any other name gets its date
             ' on the company-level file.
-            Case "tblSklad", "tblSkladCijene", "tblSkladPOS", "tblSkladKasaGrupaPrint"
+            Case "tblSklad", "tblSkladCijene", "tblSkladCijeneB", "tblSkladPOS", "tblSkladKasaGrupaPrint", "tblSkladAkcije"
                 FajlDS = FajlDS1
 
         End Select
@@ -586,9 +592,12 @@ Module modZipUnzip
 
         End Try
 
+        Dim fss As System.IO.FileStream = Nothing
+        Dim zipBackupFile As ZipInputStream = Nothing
+        Dim fs As System.IO.FileStream = Nothing
         Try
-            Dim fss As System.IO.FileStream = New System.IO.FileStream(Fajl, System.IO.FileMode.Open)
-            Dim zipBackupFile As ZipInputStream = New ZipInputStream(fss)
+            fss = New System.IO.FileStream(Fajl, System.IO.FileMode.Open)
+            zipBackupFile = New ZipInputStream(fss)
             ' Entries are decrypted with gZipPassword. A wrong password throws into the catch
             ' below.
             zipBackupFile.Password = gZipPassword
@@ -602,7 +611,7 @@ Module modZipUnzip
                 Dim buffer(2048) As Byte
                 ' Every entry is written to the same temp path named after the archive, so each
                 ' one replaces the previous and only the last is read.
-                Dim fs As System.IO.FileStream = System.IO.File.Create(sbFolder)
+                fs = System.IO.File.Create(sbFolder)
                 iBuff = zipBackupFile.Read(buffer, 0, buffer.Length)
                 Do While iBuff > 0
                     fs.Write(buffer, 0, iBuff)
@@ -621,6 +630,10 @@ Module modZipUnzip
 
         Catch ex As Exception
 
+        Finally
+            fs?.Dispose()
+            zipBackupFile?.Dispose()
+            fss?.Dispose()
         End Try
 
         Try
@@ -754,7 +767,7 @@ Module modZipUnzip
         Folder_Structure() 'obezbedi da foldder strukture postoje ako ih nema kreira ih
 
         Select Case ImeFajla
-            Case "tblSklad", "tblSkladCijene", "tblSkladPOS", "tblSkladKasaGrupaPrint", "tblSkladAkcije"
+            Case "tblSklad", "tblSkladCijene", "tblSkladCijeneB", "tblSkladPOS", "tblSkladKasaGrupaPrint", "tblSkladAkcije"
                 FajlDS = fajlDS2
         End Select
 
@@ -815,7 +828,7 @@ Module modZipUnzip
         Folder_Structure() 'obezbedi da folder strukture postoje ako ih nema kreira ih
 
         Select Case ImeFajla
-            Case "tblSklad", "tblSkladCijene", "tblSkladPOS", "tblSkladKasaGrupaPrint", "tblSkladAkcije"
+            Case "tblSklad", "tblSkladCijene", "tblSkladCijeneB", "tblSkladPOS", "tblSkladKasaGrupaPrint", "tblSkladAkcije"
                 FajlDS = fajlDS2
         End Select
 
