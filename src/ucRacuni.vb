@@ -24,6 +24,8 @@ Public Class ucRacuni
                 wSVC.Dashboard_RacuniAsync(gFirmaGUID, wSVC)
             Catch ex As Exception
                 ProgressStanja.Visible = False
+                wSVC.Abort()
+                GlobalServiceMessage(Me.GetType.Name & "-" & System.Reflection.MethodInfo.GetCurrentMethod.Name, ex.ToString)
             End Try
         Else
             ProgressStanja.Visible = False
