@@ -42,10 +42,11 @@ Public Class xxForma
     End Sub
 
     ''' <summary>
-    ''' sourceDS is Nothing until btnMalImport has loaded a file. WriteXml runs outside the Try, so
-    ''' any exception there is not caught.
+    ''' sourceDS is Nothing until btnMalImport has loaded a file, and until then this does nothing.
+    ''' WriteXml runs outside the Try, so any exception there is not caught.
     ''' </summary>
     Private Sub btnMALPripremaFajla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMALPripremaFajla.Click
+        If sourceDS Is Nothing Then Return
         Dim DS5 As New CloudRMServisi5.CloudRMServisi5Client
 
         DS5.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
@@ -65,8 +66,10 @@ Public Class xxForma
             ' DS is filled by the call. A non-empty value is shown as a warning and does not raise
             ' an exception.
             DS5.Faktura_UF_Elsavan(gFirmaGUID, DataStream, DS)
+            DS5.Close()
             If Not String.IsNullOrEmpty(DS) Then WarningMessage(DS)
         Catch ex As Exception
+            DS5.Abort()
             MsgBox(ex.ToString)
         End Try
     End Sub
