@@ -36,7 +36,9 @@ Partial Public Class classPOSKasa
                         If DS.Tables(0).Rows.Count > 0 Then
                             'Dodavanje Konobara
                             For i As Integer = 0 To DS.Tables(0).Rows.Count - 1
-                                DS.Tables(0).Rows(i)("KONOBAR") = String.Format("{0} {1}", mColUsers(DS.Tables(0).Rows(i)("RMZ_USERID").ToString()).Ime, mColUsers(DS.Tables(0).Rows(i)("RMZ_USERID").ToString()).Prezime)
+                                If mColUsers.Contains(DS.Tables(0).Rows(i)("RMZ_USERID").ToString()) Then
+                                    DS.Tables(0).Rows(i)("KONOBAR") = String.Format("{0} {1}", mColUsers(DS.Tables(0).Rows(i)("RMZ_USERID").ToString()).Ime, mColUsers(DS.Tables(0).Rows(i)("RMZ_USERID").ToString()).Prezime)
+                                End If
                             Next
                         Else
                             ' An online result with no tables or no rows comes back as Nothing.
