@@ -198,7 +198,9 @@ Partial Public Class classPOSKasa
 
         If dtSmjena.Rows.Count > 0 Then
             For intRowIndex As Int32 = 0 To dtSmjena.Rows.Count - 1
-                dtSmjena.Rows(intRowIndex)("KONOBAR") = String.Format("{0} {1}", mColUsers.Item(dtSmjena.Rows(intRowIndex)("RMZ_USERID").ToString).Ime, mColUsers.Item(dtSmjena.Rows(intRowIndex)("RMZ_USERID").ToString).Prezime)
+                If mColUsers.Contains(dtSmjena.Rows(intRowIndex)("RMZ_USERID").ToString) Then
+                    dtSmjena.Rows(intRowIndex)("KONOBAR") = String.Format("{0} {1}", mColUsers.Item(dtSmjena.Rows(intRowIndex)("RMZ_USERID").ToString).Ime, mColUsers.Item(dtSmjena.Rows(intRowIndex)("RMZ_USERID").ToString).Prezime)
+                End If
 
             Next
             ' Marks the name edits as unchanged, so the table carries no pending modifications.
