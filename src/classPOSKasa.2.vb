@@ -518,7 +518,10 @@ Partial Public Class classPOSKasa
             End If
 
         Catch pperr As Exception
-            sqlTrans.Rollback()
+            Try
+                sqlTrans.Rollback()
+            Catch
+            End Try
             _GeneriraniID = 0
             ' Show any error message.
             WarningMessage(pperr.Message)
