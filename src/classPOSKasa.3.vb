@@ -438,7 +438,10 @@ Partial Public Class classPOSKasa
 
         Catch ex As Exception
 
-            tran.Rollback()
+            Try
+                tran.Rollback()
+            Catch
+            End Try
 
             rmzID = 0
 
