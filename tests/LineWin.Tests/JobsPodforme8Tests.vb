@@ -460,4 +460,20 @@ Public Class JobsPodforme8Tests
         End Using
     End Sub
 
+
+    ' The touch till's orders of a table (classPOSKasa.POS_NarudzbeZaStol, which TouchStoloviForm and TouchPlacanjeForm
+    ' read): an order line of a waiter who is not among the firm's users (one since deleted) comes back with no waiter's
+    ' name; the table's orders are not lost to a service error.
+    <Fact>
+    Public Sub TouchTillKeepsTheTablesOrderOfAWaiterWhoIsNoUser()
+        Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), "JobsPodforme8Sto_" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(folder)
+        Pisi(folder, "POS", "Narudzbe", {"RMZ_ID", "RMS_SIFRA", "RMZ_POS_STOL", "RMZ_USERID", "KONOBAR"}, {New Object() {1, "A1", 3S, Guid.NewGuid().ToString(), ""}})
+        Posluzi(folder)
+        Dim narudzbe As DataTable = Nothing
+        Assert.Equal(0, ZatvoriPoruke(Sub() narudzbe = classPOSKasa.POS_NarudzbeZaStol(2S, 3S)))
+        Assert.Equal("A1", CStr(narudzbe.Rows.Cast(Of DataRow)().Single()("RMS_SIFRA")))
+        IO.Directory.Delete(folder, True)
+    End Sub
+
 End Class
