@@ -354,4 +354,21 @@ Public Class ScreensCTests
         End Using
     End Sub
 
+
+    ' A receipt of shift 2 sold by a waiter who is not among the firm's users (one since deleted): the shift's overview
+    ' still lists its line, without a waiter's name and without a service error.
+    <Fact>
+    Public Sub TouchPOSAdminFormShowsTheShiftLineOfAWaiterWhoIsNoUser()
+        ScreensBTests.Dokument(New classRMZag With {.P02_RMZ_SKLADISTE = GetKasa.Skladiste, .P28_RMZ_POS_KASA = GetKasa.Kasa, .P29_RMZ_POS_SMJENA = 2, .P09_RMZ_VD = 21,
+                                                    .P03_RMZ_DOK = "2", .P04_RMZ_DATDOK = Today, .P41_RMZ_USERID = Guid.NewGuid()},
+                               "RMS_SIFRA,RMS_IZLAZ,RMS_MPC,RMS_IZLAZMPV", {"A1", 1D, 5D, 5D})
+        Using f As New TouchPOSAdminForm
+            f.trenutnaSmjena = 2
+            Assert.Equal(0, ZatvoriPoruke(Sub() f.PregledSmjene()))
+            Dim red = Tabela(f.GControl).Rows.Cast(Of DataRow)().Single()
+            Assert.Equal("", CStr(red("KONOBAR")))
+            Assert.Equal(5D, CDec(red("RMS_IZLAZMPV")))
+        End Using
+    End Sub
+
 End Class
