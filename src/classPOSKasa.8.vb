@@ -309,6 +309,7 @@ Partial Public Class classPOSKasa
                 ' close that same client.
                 client.BeginMaksimalniDugPartnera_Preostalo(gFirmaGUID, ZaPartnera, MaksDug, tipDuga, NaDan, maxDugVrijediOd, rCallBack, client)
             Catch ex As Exception
+                client.Abort()
                 GlobalServiceMessage("classPOSKasa-MaksimalniDugPartneraAsync", ex.ToString())
             End Try
         End If
@@ -354,6 +355,7 @@ Partial Public Class classPOSKasa
                 Raspolozivo = client.RaspolozivostArtiklaZaPOS(gFirmaGUID, Artikal, uProdavnici)
                 client.Close()
             Catch ex As Exception
+                client.Abort()
                 GlobalServiceMessage("classRM-RaspolozivostArtiklaAsync", ex.ToString())
             End Try
         End If
@@ -375,6 +377,7 @@ Partial Public Class classPOSKasa
             Try
                 client.BeginRaspolozivostArtiklaZaPOS(gFirmaGUID, Artikal, uProdavnici, rCallBack, client)
             Catch ex As Exception
+                client.Abort()
                 GlobalServiceMessage("classRM-RaspolozivostArtiklaAsync", ex.ToString())
             End Try
         End If
