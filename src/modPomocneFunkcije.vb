@@ -28,7 +28,7 @@ Partial Module modPomocneFunkcije
         ' same name reuse one file, and any earlier copy is deleted first.
         Dim Putanja As String = System.IO.Path.GetTempPath & "\" & DefaultFileNameWithoutExtension & ".xls"
         Dim strCon1000 As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Putanja & ";Extended Properties=""Excel 8.0;"""
-        Dim strCon2007ml As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Putanja & ";Extended Properties='Excel 12.0 Xml;HDR=No;'"
+        Dim strCon2007ml As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Putanja & ";Extended Properties='Excel 12.0 Xml;HDR=YES;'"
         Dim strCon2007 As String = "Provider=Microsoft.ACE.OLEDB.14.0;Data Source=" & Putanja & ";Extended Properties=""Excel 12.0;HDR=YES;"""
         Dim excelConnection As OleDb.OleDbConnection
         Dim SQLCR As String = ""
@@ -64,7 +64,8 @@ Partial Module modPomocneFunkcije
             Try
                 File.Delete(Putanja)
             Catch ex As Exception
-
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
         End If
         ' With PrvoJet False the order is ACE 14, then ACE 12 Xml, then Jet 4.0. With True the
@@ -118,8 +119,15 @@ Partial Module modPomocneFunkcije
         SQLCR = SQLCR.Substring(0, SQLCR.Length - 1)
         SQLCR = SQLCR & ")"
         oleCmd = New OleDb.OleDbCommand(SQLCR, excelConnection)
-        oleCmd.ExecuteNonQuery()
-        oleCmd.Dispose()
+        Try
+            oleCmd.ExecuteNonQuery()
+        Catch
+            excelConnection.Close()
+            excelConnection.Dispose()
+            Throw
+        Finally
+            oleCmd.Dispose()
+        End Try
 
 
         SQLCR = ""
@@ -132,7 +140,7 @@ Partial Module modPomocneFunkcije
         SQLCR = SQLCR.Substring(0, SQLCR.Length - 1)
         SQLCR = SQLCR & ") VALUES ("
         For i = 0 To DT.Columns.Count - 1
-            SQLCR = SQLCR & "@" & DT.Columns(i).ColumnName & ","
+            SQLCR = SQLCR & "?,"
         Next
         SQLCR = SQLCR.Substring(0, SQLCR.Length - 1)
         SQLCR = SQLCR & ")"
@@ -151,16 +159,6 @@ Partial Module modPomocneFunkcije
                     End If
 
                     param = New OleDb.OleDbParameter("@" & DT.Columns(countCol).ColumnName, OleType(DT.Columns(countCol).DataType.ToString))
-                    ' When this branch runs, text longer than 254 characters is cut to its first
-                    ' 254 in the caller's row before it is bound. A 300-character value keeps
-                    ' characters 1 to 254.
-                    If param.DbType = OleDb.OleDbType.Empty Then
-                        If NullToPrazno(DT.Rows(i).Item(countCol)) <> "" Then
-                            If DT.Rows(i).Item(countCol).ToString.Length > 254 Then
-                                DT.Rows(i).Item(countCol) = DT.Rows(i).Item(countCol).ToString.Substring(0, 254)
-                            End If
-                        End If
-                    End If
 
                     Select Case DT.Columns(countCol).DataType.ToString
                         ' Nulls in these columns go through NullToNula instead of becoming DBNull.
@@ -188,6 +186,16 @@ Partial Module modPomocneFunkcije
                             End Try
 
                     End Select
+                    ' When this branch runs, text longer than 254 characters is cut to its first
+                    ' 254 in the bound value only; the caller's row keeps its full text. A
+                    ' 300-character value keeps characters 1 to 254.
+                    If param.DbType = OleDb.OleDbType.Empty Then
+                        If NullToPrazno(param.Value) <> "" Then
+                            If param.Value.ToString.Length > 254 Then
+                                param.Value = param.Value.ToString.Substring(0, 254)
+                            End If
+                        End If
+                    End If
 
                     oleCmd.Parameters.Add(param)
                 Next
@@ -242,17 +250,8 @@ Partial Module modPomocneFunkcije
         ExcelKontrola.Text = "ExcelExport"
 
 
-        ' This path has no folder, so it is resolved against the current directory, not the folder
-        ' the user picks.
-        If System.IO.File.Exists(DefaultFileNameWithoutExtension & ".xlsx") Then
-            Try
-                System.IO.File.Delete(DefaultFileNameWithoutExtension & ".xlsx")
-            Catch ex As Exception
-            End Try
-        End If
-
-        ' True writes the column names as a header row, and the data starts at A1.
-        ExcelKontrola.Document.Worksheets(0).Import(DT, True, 0, 0)
+        ' WithColums True writes the column names as a header row, and the data starts at A1.
+        ExcelKontrola.Document.Worksheets(0).Import(DT, WithColums, 0, 0)
 
         ExcelKontrola.Document.Options.Save.CurrentFileName = DefaultFileNameWithoutExtension
         ExcelKontrola.SaveDocumentAs()
@@ -267,7 +266,7 @@ Partial Module modPomocneFunkcije
     Friend Sub Export_DT_Excel_Specific(DT As DataTable, Optional ByVal DefaultFileNameWithoutExtension As String = "Export", Optional ByVal GVColums As GridColumnCollection = Nothing, Optional ByVal VrstaJet As Short = 0)
         Dim Putanja As String = System.IO.Path.GetTempPath & "\" & DefaultFileNameWithoutExtension & ".xls"
         Dim strCon1000 As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Putanja & ";Extended Properties=""Excel 8.0;"""
-        Dim strCon2007ml As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Putanja & ";Extended Properties='Excel 12.0 Xml;HDR=No;'"
+        Dim strCon2007ml As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Putanja & ";Extended Properties='Excel 12.0 Xml;HDR=YES;'"
         Dim strCon2007 As String = "Provider=Microsoft.ACE.OLEDB.14.0;Data Source=" & Putanja & ";Extended Properties=""Excel 12.0;HDR=YES;"""
         Dim excelConnection As OleDb.OleDbConnection = Nothing
         Dim SQLCR As String = ""
@@ -298,7 +297,8 @@ Partial Module modPomocneFunkcije
             Try
                 File.Delete(Putanja)
             Catch ex As Exception
-
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
         End If
         ' If Open fails, the message is shown and the Sub returns before any table is created.
@@ -333,8 +333,15 @@ Partial Module modPomocneFunkcije
         SQLCR = SQLCR.Substring(0, SQLCR.Length - 1)
         SQLCR = SQLCR & ")"
         oleCmd = New OleDb.OleDbCommand(SQLCR, excelConnection)
-        oleCmd.ExecuteNonQuery()
-        oleCmd.Dispose()
+        Try
+            oleCmd.ExecuteNonQuery()
+        Catch
+            excelConnection.Close()
+            excelConnection.Dispose()
+            Throw
+        Finally
+            oleCmd.Dispose()
+        End Try
 
         SQLCR = ""
         SQLCR = "INSERT INTO ExportedData ( "
@@ -344,7 +351,7 @@ Partial Module modPomocneFunkcije
         SQLCR = SQLCR.Substring(0, SQLCR.Length - 1)
         SQLCR = SQLCR & ") VALUES ("
         For i = 0 To DT.Columns.Count - 1
-            SQLCR = SQLCR & "@" & DT.Columns(i).ColumnName & ","
+            SQLCR = SQLCR & "?,"
         Next
         SQLCR = SQLCR.Substring(0, SQLCR.Length - 1)
         SQLCR = SQLCR & ")"
@@ -357,13 +364,6 @@ Partial Module modPomocneFunkcije
                     If DT.Columns(countCol).ColumnName = "SKC_ATRAKTIVANOD" Then
                     End If
                     param = New OleDb.OleDbParameter("@" & DT.Columns(countCol).ColumnName, OleType(DT.Columns(countCol).DataType.ToString))
-                    If param.DbType = OleDb.OleDbType.Empty Then
-                        If NullToPrazno(DT.Rows(i).Item(countCol)) <> "" Then
-                            If DT.Rows(i).Item(countCol).ToString.Length > 254 Then
-                                DT.Rows(i).Item(countCol) = DT.Rows(i).Item(countCol).ToString.Substring(0, 254)
-                            End If
-                        End If
-                    End If
 
                     Select Case DT.Columns(countCol).DataType.ToString
                         Case "System.Decimal", "System.Double", "System.Single", "System.Int16", "System.Int32"
@@ -386,6 +386,13 @@ Partial Module modPomocneFunkcije
                             End Try
 
                     End Select
+                    If param.DbType = OleDb.OleDbType.Empty Then
+                        If NullToPrazno(param.Value) <> "" Then
+                            If param.Value.ToString.Length > 254 Then
+                                param.Value = param.Value.ToString.Substring(0, 254)
+                            End If
+                        End If
+                    End If
 
                     oleCmd.Parameters.Add(param)
                 Next
