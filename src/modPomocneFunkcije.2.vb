@@ -85,11 +85,13 @@ Partial Module modPomocneFunkcije
         End If
 
         ' An old temp file is deleted so CREATE TABLE starts in a fresh workbook. If the delete
-        ' fails, the error is ignored.
+        ' fails, the export stops with its message.
         If System.IO.File.Exists(TMPXLS) Then
             Try
                 System.IO.File.Delete(TMPXLS)
-            Catch
+            Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
         End If
         Try
@@ -132,8 +134,15 @@ Partial Module modPomocneFunkcije
         CMDString = CMDString + ")"
 
         cmd = New OleDb.OleDbCommand(CMDString, conn)
-        cmd.ExecuteNonQuery()
-        cmd.Dispose()
+        Try
+            cmd.ExecuteNonQuery()
+        Catch
+            conn.Close()
+            conn.Dispose()
+            Throw
+        Finally
+            cmd.Dispose()
+        End Try
 
         CMDString = ""
         'Dodaj sve kolone
@@ -149,7 +158,7 @@ Partial Module modPomocneFunkcije
         For I1 = 0 To DT.Columns.Count - 1
             ' OleDb binds parameters by the order they are added, not by name. The Add order in
             ' the row loop must follow this column order.
-            CMDString = CMDString & "@" & DT.Columns(I1).ColumnName & ","
+            CMDString = CMDString & "?,"
         Next
 
         CMDString = CMDString.Substring(0, CMDString.Length - 1)
@@ -166,13 +175,6 @@ Partial Module modPomocneFunkcije
                     ErrDesc = I1 & "/" & I2 & ": " & DT.Columns(I2).ColumnName & " " & DT.Columns(I2).DataType.ToString
 
                     OleParam = New OleDb.OleDbParameter("@" & DT.Columns(I2).ColumnName, OleType(DT.Columns(I2).DataType.ToString))
-
-                    ' Text longer than 254 characters is cut to its first 254 characters. For
-                    ' example, a 300 character value keeps 254. The cut is written back into DT,
-                    ' and it runs before the Select so the parameter gets the shortened value.
-                    If OleParam.DbType = DbType.AnsiString AndAlso NullToPrazno(DT.Rows(I1).Item(I2)) <> "" Then
-                        If DT.Rows(I1).Item(I2).ToString.Length > 254 Then DT.Rows(I1).Item(I2) = DT.Rows(I1).Item(I2).ToString.Substring(0, 254)
-                    End If
 
                     Select Case DT.Columns(I2).DataType.ToString
                         Case "System.Decimal", "System.Double", "System.Single", "System.Int16", "System.Int32"
@@ -198,6 +200,12 @@ Partial Module modPomocneFunkcije
                             End Try
 
                     End Select
+                    ' Text longer than 254 characters is cut to its first 254 characters. For
+                    ' example, a 300 character value keeps 254. Only the bound value is cut; DT
+                    ' keeps the full text.
+                    If OleParam.DbType = DbType.AnsiString AndAlso NullToPrazno(OleParam.Value) <> "" Then
+                        If OleParam.Value.ToString.Length > 254 Then OleParam.Value = OleParam.Value.ToString.Substring(0, 254)
+                    End If
                     cmd.Parameters.Add(OleParam)
                 Next
                 cmd.ExecuteNonQuery()
@@ -259,7 +267,7 @@ Partial Module modPomocneFunkcije
         End If
 
         Dim connStrJET As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & TMPXLS & ";Extended Properties=""Excel 8.0;"""
-        Dim connStrACE12 As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & TMPXLS & ";Extended Properties='Excel 12.0 Xml;HDR=No;'"
+        Dim connStrACE12 As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & TMPXLS & ";Extended Properties='Excel 12.0 Xml;HDR=YES;'"
         Dim connStrACE As String = "Provider=Microsoft.ACE.OLEDB.14.0;Data Source=" & TMPXLS & ";Extended Properties=""Excel 12.0;HDR=YES;"""
         Dim conn As OleDb.OleDbConnection
         Dim CMDString As String = ""
@@ -284,6 +292,8 @@ Partial Module modPomocneFunkcije
             Try
                 IO.File.Delete(TMPXLS)
             Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
 
         End If
@@ -321,8 +331,8 @@ Partial Module modPomocneFunkcije
 
 
         ' Each workbook column is named by its caption, or by its FieldName when the SafeCap of
-        ' the caption is empty. The two loops below must follow the same rule so that names and
-        ' order match.
+        ' the caption is empty. The INSERT column list below must follow the same rule so that
+        ' names and order match.
         CMDString = "CREATE TABLE ExportedData ( "
         For I1 = 0 To GV.VisibleColumns.Count - 1
                 If SafeCap(GV.VisibleColumns(I1).Caption) = "" Then
@@ -338,8 +348,15 @@ Partial Module modPomocneFunkcije
         CMDString = CMDString + ")"
 
         cmd = New OleDb.OleDbCommand(CMDString, conn)
-        cmd.ExecuteNonQuery()
-        cmd.Dispose()
+        Try
+            cmd.ExecuteNonQuery()
+        Catch
+            conn.Close()
+            conn.Dispose()
+            Throw
+        Finally
+            cmd.Dispose()
+        End Try
 
         CMDString = ""
 
@@ -359,30 +376,20 @@ Partial Module modPomocneFunkcije
 
         'Dodaj sve parametre
         For I1 = 0 To GV.VisibleColumns.Count - 1
-            If SafeCap(GV.VisibleColumns(I1).Caption) = "" Then
-                CMDString = CMDString & "@" & SafeCap(GV.VisibleColumns(I1).FieldName) & ","
-            Else
-                CMDString = CMDString & "@" & SafeCap(GV.VisibleColumns(I1).Caption) & ","
-            End If
+            CMDString = CMDString & "?,"
         Next
 
         CMDString = CMDString.Substring(0, CMDString.Length - 1)
         CMDString = CMDString & ")"
         Try
-            ' Rows are read by view row index from 0 to RowCount - 1.
-            For I1 = 0 To GV.RowCount - 1
+            ' Rows are read by data row handle from 0 to DataRowCount - 1, so group rows are skipped.
+            For I1 = 0 To GV.DataRowCount - 1
                 cmd = New OleDb.OleDbCommand(CMDString, conn)
                 For I2 = 0 To GV.VisibleColumns.Count - 1
                     ErrDesc = I1 & "/" & I2 & ": " & SafeCap(GV.VisibleColumns(I2).Caption) & ", " & GV.VisibleColumns(I2).ColumnType.ToString
                     ' Binding is by position, so this parameter name does not need to match the
                     ' placeholder. Only the Add order matters.
                     OleParam = New OleDb.OleDbParameter("@" & SafeCap(GV.VisibleColumns(I2).Caption) & ",", OleType(GV.VisibleColumns(I2).ColumnType.ToString))
-
-                    If OleParam.DbType = DbType.AnsiString AndAlso NullToPrazno(GV.GetRowCellValue(I1, GV.VisibleColumns(I2))) <> "" Then
-                        ' Text over 254 characters is cut to 254 and written back into the grid
-                        ' row through SetRowCellValue.
-                        If GV.GetRowCellValue(I1, GV.VisibleColumns(I2)).ToString.Length > 254 Then GV.SetRowCellValue(I1, GV.VisibleColumns(I2), GV.GetRowCellValue(I1, GV.VisibleColumns(I2)).ToString.Substring(0, 254))
-                    End If
 
 
                     Select Case GV.VisibleColumns(I2).ColumnType.ToString
@@ -401,6 +408,11 @@ Partial Module modPomocneFunkcije
                         Case Else
                             OleParam.Value = NullToPrazno(GV.GetRowCellValue(I1, GV.VisibleColumns(I2)))
                     End Select
+                    If OleParam.DbType = DbType.AnsiString AndAlso NullToPrazno(OleParam.Value) <> "" Then
+                        ' Text over 254 characters is cut to 254 in the bound value only; the grid
+                        ' row keeps its full text.
+                        If OleParam.Value.ToString.Length > 254 Then OleParam.Value = OleParam.Value.ToString.Substring(0, 254)
+                    End If
                     cmd.Parameters.Add(OleParam)
                 Next
                 cmd.ExecuteNonQuery()
