@@ -34,12 +34,14 @@ Partial Module modPomocneFunkcije
                 GV.Columns.RemoveAt(LoopCtr)
             End If
         Next
-        ' The temp file has the same name on every call. If the delete fails, that is ignored and
-        ' the export carries on against whatever file is there.
+        ' The temp file has the same name on every call. If the delete fails, the export stops
+        ' with its message.
         If File.Exists(FileLoc) Then
             Try
                 System.IO.File.Delete(FileLoc)
-            Catch
+            Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
         End If
 
@@ -73,8 +75,8 @@ Partial Module modPomocneFunkcije
 
         sSql = "CREATE TABLE ExportedData ( "
         For LoopCtr = 0 To GV.VisibleColumns.Count - 1
-            ' If the cleaned caption is empty, the cleaned FieldName is used instead. The CREATE,
-            ' INSERT column and VALUES lists all apply this same rule so the names match.
+            ' If the cleaned caption is empty, the cleaned FieldName is used instead. The CREATE
+            ' and INSERT column lists both apply this same rule so the names match.
             If SafeCap(GV.VisibleColumns(LoopCtr).Caption) = "" Then
                 sSql = sSql & " [" & SafeCap(GV.VisibleColumns(LoopCtr).FieldName) & "] " & ExcelType(GV.VisibleColumns(LoopCtr).ColumnType.ToString) & ","
             Else
@@ -85,8 +87,15 @@ Partial Module modPomocneFunkcije
         sSql = sSql.Substring(0, sSql.Length - 1)
         sSql = sSql & ")"
         oledb_command = New System.Data.OleDb.OleDbCommand(sSql, oledb_conn)
-        oledb_command.ExecuteNonQuery()
-        oledb_command.Dispose()
+        Try
+            oledb_command.ExecuteNonQuery()
+        Catch
+            oledb_conn.Close()
+            oledb_conn.Dispose()
+            Throw
+        Finally
+            oledb_command.Dispose()
+        End Try
 
         sSql = ""
         sSql = "INSERT INTO ExportedData ( "
@@ -100,18 +109,14 @@ Partial Module modPomocneFunkcije
         sSql = sSql.Substring(0, sSql.Length - 1)
         sSql = sSql & ") VALUES ("
         For LoopCtr = 0 To GV.VisibleColumns.Count - 1
-            If SafeCap(GV.VisibleColumns(LoopCtr).Caption) = "" Then
-                sSql = sSql & "@" & SafeCap(GV.VisibleColumns(LoopCtr).FieldName) & ","
-            Else
-                sSql = sSql & "@" & SafeCap(GV.VisibleColumns(LoopCtr).Caption) & ","
-            End If
+            sSql = sSql & "?,"
         Next
         sSql = sSql.Substring(0, sSql.Length - 1)
         sSql = sSql & ")"
         Try
             ' A new command is built for each grid row. OLE DB binds parameters by position, so
             ' they must be added in the same VisibleColumns order as the INSERT column list.
-            For LoopCtr = 0 To GV.RowCount - 1
+            For LoopCtr = 0 To GV.DataRowCount - 1
                 oledb_command = New System.Data.OleDb.OleDbCommand(sSql, oledb_conn)
                 For ParamCtr = 0 To GV.VisibleColumns.Count - 1
                     ' This holds the row/column of the cell being processed so the error message
@@ -119,16 +124,6 @@ Partial Module modPomocneFunkcije
                     ' column.
                     sParamName = LoopCtr & "/" & ParamCtr & ": " & SafeCap(GV.VisibleColumns(ParamCtr).Caption) & ", " & GV.VisibleColumns(ParamCtr).ColumnType.ToString
                     oledb_parameter = New System.Data.OleDb.OleDbParameter("@" & SafeCap(GV.VisibleColumns(ParamCtr).Caption) & ",", OleType(GV.VisibleColumns(ParamCtr).ColumnType.ToString))
-                    ' Only parameters typed AnsiString are cut to 254 characters. The shortened
-                    ' text is written back into the grid row, so the view shows the truncated
-                    ' value afterwards.
-                    If oledb_parameter.DbType = DbType.AnsiString Then
-                        If NullToPrazno(GV.GetRowCellValue(LoopCtr, GV.VisibleColumns(ParamCtr))) <> "" Then
-                            If GV.GetRowCellValue(LoopCtr, GV.VisibleColumns(ParamCtr)).ToString.Length > 254 Then
-                                GV.SetRowCellValue(LoopCtr, GV.VisibleColumns(ParamCtr), GV.GetRowCellValue(LoopCtr, GV.VisibleColumns(ParamCtr)).ToString.Substring(0, 254))
-                            End If
-                        End If
-                    End If
                     Select Case GV.VisibleColumns(ParamCtr).ColumnType.ToString
                         Case "System.String"
                             oledb_parameter.Value = NullToPrazno(GV.GetRowCellValue(LoopCtr, GV.VisibleColumns(ParamCtr)))
@@ -145,6 +140,15 @@ Partial Module modPomocneFunkcije
                         Case Else
                             oledb_parameter.Value = NullToPrazno(GV.GetRowCellValue(LoopCtr, GV.VisibleColumns(ParamCtr)))
                     End Select
+                    ' Only parameters typed AnsiString are cut to 254 characters. Only the bound
+                    ' value is shortened; the grid row keeps its full text.
+                    If oledb_parameter.DbType = DbType.AnsiString Then
+                        If NullToPrazno(oledb_parameter.Value) <> "" Then
+                            If oledb_parameter.Value.ToString.Length > 254 Then
+                                oledb_parameter.Value = oledb_parameter.Value.ToString.Substring(0, 254)
+                            End If
+                        End If
+                    End If
                     oledb_command.Parameters.Add(oledb_parameter)
                 Next
                 oledb_command.ExecuteNonQuery()
@@ -152,6 +156,8 @@ Partial Module modPomocneFunkcije
             Next
         Catch ex As Exception
             MsgBox(sParamName & ": " & ex.ToString)
+            oledb_conn.Close()
+            oledb_conn.Dispose()
             Exit Sub
         End Try
         ' The connection is closed before the temp file is copied to the location the user picks.
@@ -210,7 +216,7 @@ Partial Module modPomocneFunkcije
                         sHead = sHead & Deli & Crap
                     End If
                 Next
-                For CtrRow As Integer = 0 To GV.RowCount - 1
+                For CtrRow As Integer = 0 To GV.DataRowCount - 1
                     sResult = ""
                     For CtrCol As Integer = 0 To GV.VisibleColumns.Count - 1
                         ' An empty first cell becomes a single space so that sResult is no longer
@@ -234,7 +240,7 @@ Partial Module modPomocneFunkcije
                         End If
                     Next
                     ' The last row gets no trailing line break.
-                    If CtrRow = GV.RowCount - 1 Then
+                    If CtrRow = GV.DataRowCount - 1 Then
                         Sb.Append(sResult)
                     Else
                         Sb.AppendLine(sResult)
@@ -293,7 +299,7 @@ Partial Module modPomocneFunkcije
                         End If
                     Next
                 End If
-                For CtrRow As Integer = 0 To GV.RowCount - 1
+                For CtrRow As Integer = 0 To GV.DataRowCount - 1
                     sResult = ""
                     For CtrCol As Integer = 0 To GV.VisibleColumns.Count - 1
                         ' Same rule as in Export_GV_CSV: a blank first cell is written as a space
@@ -315,7 +321,7 @@ Partial Module modPomocneFunkcije
                             End If
                         End If
                     Next
-                    If CtrRow = GV.RowCount - 1 Then
+                    If CtrRow = GV.DataRowCount - 1 Then
                         Sb.Append(sResult)
                     Else
                         Sb.AppendLine(sResult)
