@@ -61,7 +61,7 @@ Partial Module modPomocneFunkcije
             Dt.Columns.Add(GV.VisibleColumns(I).FieldName, GV.VisibleColumns(I).ColumnType)
         Next
         Dt.AcceptChanges()
-        For I = 0 To GV.RowCount - 1
+        For I = 0 To GV.DataRowCount - 1
             Dim dr As DataRow
             dr = Dt.NewRow
             For j = 0 To GV.VisibleColumns.Count - 1
