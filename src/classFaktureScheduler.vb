@@ -116,6 +116,7 @@ Public Class classFaktureScheduler : Implements IDisposable
                                   active_end_time)
             wsvc.Close()
         Catch ex As Exception
+            wsvc.Abort()
             GlobalServiceMessage(Me.GetType().Name & "-" & System.Reflection.MethodBase.GetCurrentMethod.Name, ex.ToString())
         End Try
         Return errMsg
