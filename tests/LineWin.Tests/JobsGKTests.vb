@@ -446,4 +446,16 @@ Public Class JobsGKTests
         End Using
     End Sub
 
+    ' The admin manager's Ctrl+Alt+F11 screen (xxForma): preparing the file before any file was imported does nothing.
+    <Fact>
+    Public Sub AdminManagerXxFormaPreparesNothingBeforeAnImport()
+        Using f As New MainForm
+            Dim a = Prikazi(Of AdminManagerForm)(f, Nothing, f.OsnovniAdminManager)
+            a.txtSQL.Text = "ctrl+alt+f11"
+            Klik(a.btnRun)
+            Dim x = f.MdiChildren.OfType(Of xxForma)().Single()
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(x.btnMALPripremaFajla)))
+        End Using
+    End Sub
+
 End Class
