@@ -75,6 +75,7 @@ Public Class classSSSifrarnik
             tab = myREF.PopulateGridPlociceSQL(gFirmaGUID)
             myREF.Close()
         Catch ex As Exception
+            myREF.Abort()
             GlobalServiceMessage("clasSSIfraranik-UpdateFlagRashod", ex.ToString)
             tab = Nothing
         End Try
@@ -258,6 +259,7 @@ Public Class classSSSifrarnik
                 MsgBox(OutMess)
             End If
         Catch ex As Exception
+            myREF.Abort()
             GlobalServiceMessage("clasSSIfraranik-UpdateFlagRashod", ex.ToString)
         End Try
 
@@ -280,6 +282,7 @@ Public Class classSSSifrarnik
             RetValue = myREF.PromjenaSifre_Stalna(gFirmaGUID, NovaSifra, StaraSifra, UpdatePostojeceg, OutMess)
             myREF.Close()
         Catch ex As Exception
+            myREF.Abort()
             ' A failed call becomes the warning text, and the cache is left untouched.
             OutMess = ex.ToString
         End Try
