@@ -393,6 +393,7 @@ Public Class classUser
                 xws.SAveUserParcijalno(myDS, strProblem)
                 xws.Close()
             Catch ex As Exception
+                xws.Abort()
                 GlobalServiceMessage("classUser-SaveUserParcijalno", ex.ToString)
             End Try
 
