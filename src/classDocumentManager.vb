@@ -254,8 +254,10 @@ Public Class classDocumentManager
             End If
             cl.Close()
         Catch ex As Net.WebException
+            cl.Abort()
             Call GlobalServiceMessage("classDokumentManager-ListByFileSystem", ex.ToString)
         Catch ex As Exception
+            cl.Abort()
             WarningMessage(mess & " " & ex.ToString)
         End Try
         Return DT
@@ -411,8 +413,10 @@ Public Class classDocumentManager
                             strReturn = Subfolder & "/" & vrijednostZaUploadData & "|" & FormatNumber(fs.Length / 1024, 2)
                         End If
                     Catch ex As Net.WebException
+                        cl.Abort()
                         Call GlobalServiceMessage("classDokumentManager-Browse", ex.ToString)
                     Catch ex As Exception
+                        cl.Abort()
                         WarningMessage(ex.ToString)
                     End Try
                     fs.Close()
@@ -529,8 +533,10 @@ Public Class classDocumentManager
                     strReturn = Subfolder & "/" & strFullName & "|" & FormatNumber(fs.Length / 1024, 2)
                 End If
             Catch ex As Net.WebException
+                cl.Abort()
                 Call GlobalServiceMessage("classDokumentManager-Browse", ex.ToString)
             Catch ex As Exception
+                cl.Abort()
                 WarningMessage(ex.ToString)
             End Try
             fs.Close()
@@ -566,8 +572,10 @@ Public Class classDocumentManager
             DokBytes = cl.DownloadDocument(gFirmaGUID, PointerName, ErrorMessage)
             cl.Close()
         Catch ex As Net.WebException
+            cl.Abort()
             Call GlobalServiceMessage("classDokumentManager-DownloadDocument", ex.ToString)
         Catch ex As Exception
+            cl.Abort()
             WarningMessage("Fajl: " & Ime & vbNewLine & ErrorMessage & " " & ex.ToString)
         End Try
         Return DokBytes
@@ -599,8 +607,10 @@ Public Class classDocumentManager
                 Exit Sub
             End If
         Catch ex As Net.WebException
+            cl.Abort()
             Call GlobalServiceMessage("classDokumentManager-Open", ex.ToString)
         Catch ex As Exception
+            cl.Abort()
             WarningMessage(ErrorMessage & " " & ex.ToString)
         End Try
         If DokBytes Is Nothing Then
@@ -634,6 +644,7 @@ Public Class classDocumentManager
             End If
             cl.Close()
         Catch ex As Exception
+            cl.Abort()
             Call GlobalServiceMessage("classDokumentManager-DeleteDocument", ex.ToString)
         End Try
         Return ErrorMessage
@@ -655,6 +666,7 @@ Public Class classDocumentManager
             End If
             cl.Close()
         Catch ex As Exception
+            cl.Abort()
             Call GlobalServiceMessage("classDokumentManager-MoveDocument", ex.ToString)
         End Try
         Return ErrorMessage
@@ -687,6 +699,7 @@ Public Class classDocumentManager
                 GlobalServiceMessage("Sync Documents", message)
             End If
         Catch ex As Exception
+            cl.Abort()
             Call GlobalServiceMessage("classDokumentManager-SyncDocuments", ex.ToString)
         End Try
     End Sub
@@ -705,6 +718,7 @@ Public Class classDocumentManager
             message = cl.UpdateOpis(gFirmaGUID, SubFolder, FileName, NoviOpis)
             cl.Close()
         Catch ex As Exception
+            cl.Abort()
             Call GlobalServiceMessage("classDokumentManager-UpdateOpis", ex.ToString)
         End Try
         Return message
