@@ -578,6 +578,7 @@ NemaTuOpreme:
         XMLFileName = XMLPath & XMLFileName
 
         xwriter = New XmlTextWriter(XMLFileName, System.Text.Encoding.GetEncoding(852))
+        Try
         xwriter.Formatting = Formatting.Indented
         xwriter.WriteStartDocument()
 
@@ -849,6 +850,11 @@ GrGr:
 
         xwriter.Flush()
         xwriter.Close()
+        Catch
+            xwriter.Close()
+            System.IO.File.Delete(XMLFileName)
+            Throw
+        End Try
         If Not IspravnoRac Then
             System.IO.File.Delete(XMLFileName)
         End If
