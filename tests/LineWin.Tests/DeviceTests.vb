@@ -83,4 +83,50 @@ Public Class DeviceTests
         End Try
     End Sub
 
+    ' Cash taken out of the till on a Tremol printer (classPeldetixXML.CashOut, as POSForm and FiskalnePostavkeForm call it
+    ' for a negative amount) asks the printer's server for a withdrawal, not for a deposit.
+    <Fact>
+    Public Sub PeldetixCashOutAsksTheServerForAWithdrawal()
+        Dim folder As String = Path.Combine(Path.GetTempPath, "LineWinFiskalni" & Guid.NewGuid.ToString("N")) & Path.DirectorySeparatorChar
+        Directory.CreateDirectory(folder)
+        Try
+            Using peldetix As New classPeldetixXML(folder)
+                peldetix.CashOut(-50D)
+            End Using
+            Dim naredba As String = File.ReadAllText(folder & "cash_out.xml")
+            Assert.Contains("Command=""CashOut""", naredba)
+            Assert.DoesNotContain("CashIn", naredba)
+        Finally
+            Directory.Delete(folder, True)
+        End Try
+    End Sub
+
+    ' A till receipt on a Tremol printer of a model other than "f" whose quantity does not fit its five characters stops
+    ' with its message, and leaves no cut-off receipt (items, no payment) in Prodaja.xml for the printer's server.
+    <Fact>
+    Public Sub PeldetixReceiptWithATooLongQuantityLeavesNoReceiptForThePrinter()
+        Dim folder As String = Path.Combine(Path.GetTempPath, "LineWinFiskalni" & Guid.NewGuid.ToString("N")) & Path.DirectorySeparatorChar
+        Directory.CreateDirectory(folder)
+        Try
+            Dim stavke As DataTable = ProdajaNaKasi(folder)
+            gDTFikalni.Rows(0)("model") = "Z"
+            stavke.Columns.Add("RMS_POPUSTPOS", GetType(Decimal))
+            stavke.Rows(1)("RMS_IZLAZ") = 120000D
+            Dim np As New DataTable("NP")
+            np.Columns.Add("TIP", GetType(Short))
+            np.Columns.Add("UPLATA", GetType(Decimal))
+            np.Rows.Add(0S, 25.75D)
+            Dim poruka As String = ""
+
+            Using peldetix As New classPeldetixXML(folder)
+                Assert.False(peldetix.PrintRacunPOS(New KupacPrimalacStrukturaPOS, "", stavke, np, "MP-18/2026", "", poruka))
+            End Using
+
+            Assert.Equal("Dužina količine je veća od 5 karaktera", poruka)
+            Assert.False(File.Exists(folder & "Prodaja.xml"))
+        Finally
+            Directory.Delete(folder, True)
+        End Try
+    End Sub
+
 End Class
