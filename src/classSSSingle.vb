@@ -212,6 +212,7 @@ Public Class classSSSingle
                 ' same instance.
                 WCFDelegat.BeginSnimiStavku_Stalna(gFirmaGUID, isNew, Drow_DS(drow, False), callBackDelegat, WCFDelegat)
             Catch ex As System.Exception
+                WCFDelegat.Abort()
                 Snimi = False
                 ' On failure an edited row is rolled back. A new row is removed from the grid's
                 ' table.
