@@ -113,8 +113,8 @@ Public Class classCarinskeTarife
                 If objToRemove IsNot Nothing Then
                     cacheCarinskeTarife.Rows.Remove(objToRemove)
                     cacheCarinskeTarife.AcceptChanges()
-                    ' The file is rewritten only while the cache still holds rows.
-                    If cacheCarinskeTarife.Rows.Count > 0 Then WriteCacheXML_Async(cacheCarinskeTarife, "tblTarifeCarina", Now())
+                    ' The file is rewritten even when the last row is removed.
+                    WriteCacheXML_Async(cacheCarinskeTarife, "tblTarifeCarina", Now())
                 End If
             End If
         Catch ex As Exception
@@ -148,6 +148,7 @@ Public Class classCarinskeTarife
             ' An exception here comes from the Begin call, before Rows.Add, so only an edited row
             ' has anything to undo.
             If Not isNew Then drow.RejectChanges()
+            cc.Abort()
             GlobalServiceMessage("classCarinskeTarife-Snimi", ex.ToString)
             Return False
         End Try
@@ -167,9 +168,9 @@ Public Class classCarinskeTarife
                 Else
                     ErrorMessage(rowID)
                 End If
-                ' On a server error, a delta refresh is queued on a pool thread so the optimistic
+                ' On a server error, a full refresh is queued on a pool thread so the optimistic
                 ' local change is brought back in line with the server.
-                System.Threading.ThreadPool.QueueUserWorkItem(AddressOf QueueCarinskeTarife, 2)
+                System.Threading.ThreadPool.QueueUserWorkItem(AddressOf QueueCarinskeTarife, 1)
             Else
                 SyncLock cacheCarinskeTarife_Lock
                     WriteCacheXML_Async(cacheCarinskeTarife, "tblTarifeCarina", Now())
