@@ -72,16 +72,16 @@ Public Class classTarife
                     cacheTarife.Rows.Remove(drow)
                 End If
                 cacheTarife.AcceptChanges()
-                ' When the last row is removed, the file is not rewritten.
-                If cacheTarife.Rows.Count > 0 Then
-                    WriteCacheXML_Async(cacheTarife, "tblTarife", Now)
-                End If
+                ' The file is rewritten even when the last row is removed, stamped with the last
+                ' sync's server time.
+                WriteCacheXML_Async(cacheTarife, "tblTarife", cacheTarife_Datum)
             End If
 
             Return nRet
 
         Catch ex As Exception
             nRet = False
+            ws.Abort()
             GlobalServiceMessage("classTarife-Brisi", ex.ToString)
             Return nRet
         End Try
@@ -119,6 +119,7 @@ Public Class classTarife
             ' The call never started, so pending edits to an existing row are undone. A new row
             ' was not added yet.
             If Not isNew Then drow.RejectChanges()
+            ws.Abort()
             GlobalServiceMessage("classTarife-Snimi", ex.ToString)
             Return False
         End Try
@@ -142,9 +143,10 @@ Public Class classTarife
                 Else
                     ErrorMessage(result)
                 End If
-                ThreadPool.QueueUserWorkItem(AddressOf QueueTarife, 2)
+                ' A full refresh (mode 1) brings a refused edit back to the server's values.
+                ThreadPool.QueueUserWorkItem(AddressOf QueueTarife, 1)
             Else
-                WriteCacheXML_Async(cacheTarife, "tblTarife", Now)
+                WriteCacheXML_Async(cacheTarife, "tblTarife", cacheTarife_Datum)
             End If
 
         Catch ex As Exception
