@@ -45,6 +45,7 @@ Public Class classNomGrupe
 
         Catch ex As Exception
             rezultat = False
+            service.Abort()
             If Not isNew Then
                 ' Only edits are rolled back. A new row is added after Begin, so it never reaches
                 ' the cache when Begin throws.
@@ -82,7 +83,7 @@ Public Class classNomGrupe
                 ThreadPool.QueueUserWorkItem(AddressOf QueueNomGrupe, 1)
 
             Else
-                WriteCacheXML_Async(cacheNomGrupe, "tblNomGrupe", Now)
+                WriteCacheXML_Async(cacheNomGrupe, "tblNomGrupe", cacheNomGrupe_Datum)
             End If
 
         Catch ex As Exception
@@ -138,8 +139,9 @@ Public Class classNomGrupe
                 If rw_del IsNot Nothing Then
                     cacheNomGrupe.Rows.Remove(rw_del)
                     cacheNomGrupe.AcceptChanges()
-                    ' The cache is written to disk even when emptied.
-                    WriteCacheXML_Async(cacheNomGrupe, "tblNomGrupe", Now)
+                    ' The cache is written to disk even when emptied, stamped with the last sync's
+                    ' server time.
+                    WriteCacheXML_Async(cacheNomGrupe, "tblNomGrupe", cacheNomGrupe_Datum)
                 End If
             End If
 
@@ -223,6 +225,7 @@ Public Class classNomGrupe
             CacheByte = service.Refresh_NomGrupe(gFirmaGUID, LastUpdate, cacheNomGrupe_Tip, CacheLastModified, ServiceReply)
             service.Close()
         Catch ex As Exception
+            service.Abort()
             ServiceReply = ex.ToString
         End Try
 
