@@ -83,9 +83,9 @@ Public Class classObrJed
                     cacheObrJed.Rows.Remove(drBrisano)
                 End If
                 cacheObrJed.AcceptChanges()
-                If cacheObrJed.Rows.Count > 0 Then
-                    WriteCacheXML_Async(cacheObrJed, "tblObrJed", Now)
-                End If
+                ' The file is rewritten even when the last unit is removed, stamped with the last
+                ' sync's server time.
+                WriteCacheXML_Async(cacheObrJed, "tblObrJed", cacheObrJed_Datum)
             End If
 
         Catch ex As Exception
@@ -115,6 +115,7 @@ Public Class classObrJed
                 wSVCSnimi)
         Catch ex As Exception
             ex.ToString()
+            wSVCSnimi.Abort()
             GlobalServiceMessage(
                 Me.GetType().Name & "-" & Reflection.MethodBase.GetCurrentMethod().Name,
                 ex.ToString
@@ -157,7 +158,7 @@ Public Class classObrJed
                 End If
             End If
 
-            WriteCacheXML_Async(cacheObrJed, "tblObrJed", Now)
+            WriteCacheXML_Async(cacheObrJed, "tblObrJed", cacheObrJed_Datum)
 
         End If
 
