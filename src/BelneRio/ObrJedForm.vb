@@ -563,9 +563,9 @@ Public Class ObrJedForm
             Else
                 ErrorMessage(sMessage)
             End If
-            ' On failure this queues the same sync-and-refresh as option 4 in the options list.
-            ' The local cache row has already been changed by then.
-            Threading.ThreadPool.QueueUserWorkItem(Sub() classObrJed.QueueObrJed(2))
+            ' On failure this queues the same full refresh as option 5 in the options list, since
+            ' the local cache row has already been changed by then.
+            Threading.ThreadPool.QueueUserWorkItem(Sub() classObrJed.QueueObrJed(1))
         Else
             ' LocateByValue returns Integer.MinValue when the code is not among the grid rows, for
             ' example when the row filter hides it. newPLU = -1 means there is no PLU to show.
