@@ -59,10 +59,9 @@ Public Class classNaciniPlacanja
                     cacheNaciniPlacanja.Rows.Remove(foundRrow)
                 End If
                 cacheNaciniPlacanja.AcceptChanges()
-                ' When the last row is deleted, the file is not rewritten.
-                If cacheNaciniPlacanja.Rows.Count > 0 Then
-                    WriteCacheXML_Async(cacheNaciniPlacanja, "tblNaciniPlacanja", Now)
-                End If
+                ' The file is rewritten even when the last row is deleted, stamped with the last
+                ' sync's server time.
+                WriteCacheXML_Async(cacheNaciniPlacanja, "tblNaciniPlacanja", cacheNaciniPlacanja_Datum)
             End If
         Catch ex As Exception
             ret = False
@@ -99,6 +98,7 @@ Public Class classNaciniPlacanja
             End If
         Catch ex As Exception
             ret = False
+            cloudSifre.Abort()
             If Not isNew Then
                 drow.RejectChanges()
             ElseIf drow.RowState <> DataRowState.Detached Then
@@ -128,13 +128,14 @@ Public Class classNaciniPlacanja
                 Else
                     ErrorMessage(cloud_Error)
                 End If
-                ThreadPool.QueueUserWorkItem(AddressOf QueueNaciniPlacanja, 2)
+                ' A full refresh brings a refused edit back to the server's values.
+                ThreadPool.QueueUserWorkItem(AddressOf QueueNaciniPlacanja, 1)
             Else
                 ' oldID is the NP_ID the row was sent with. If that row is no longer in the cache,
                 ' Find returns Nothing and the exception is logged.
                 cacheNaciniPlacanja.Rows.Find(oldID).Item("NP_ID") = newID
                 cacheNaciniPlacanja.AcceptChanges()
-                WriteCacheXML_Async(cacheNaciniPlacanja, "tblNaciniPlacanja", Now)
+                WriteCacheXML_Async(cacheNaciniPlacanja, "tblNaciniPlacanja", cacheNaciniPlacanja_Datum)
             End If
         Catch ex As Exception
             ThreadPool.QueueUserWorkItem(AddressOf QueueNaciniPlacanja, 0)
