@@ -26,20 +26,25 @@ Public Class classNapomene
         cl.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudSifrarnici"))
         Dim callback As System.AsyncCallback = AddressOf SnimiCallBack
         Try
-            ' The client travels as async state so the callback can end the call and close it.
-            cl.BeginSnimi_Napomene(gFirmaGUID, isNew, Drow_DS(drow, False), callback, cl)
+            Dim dsSnimi = Drow_DS(drow, False)
+            ' A new row is in the cache before the call starts, so the callback finds it.
             If isNew Then
                 cacheNapomene.Rows.Add(drow)
-            Else
+            End If
+            ' The client travels as async state so the callback can end the call and close it.
+            cl.BeginSnimi_Napomene(gFirmaGUID, isNew, dsSnimi, callback, cl)
+            If Not isNew Then
                 drow.AcceptChanges()
             End If
         Catch ex As Exception
             RV = False
             cl.Abort()
             If Not isNew Then
-                ' If the save cannot be sent, an edited row goes back to its last accepted values.
-                ' A new row was never added to the cache.
+                ' If the save cannot be sent, an edited row goes back to its last accepted values
+                ' and a new row leaves the cache.
                 drow.RejectChanges()
+            ElseIf drow.RowState <> DataRowState.Detached Then
+                cacheNapomene.Rows.Remove(drow)
             End If
             GlobalServiceMessage("classNapomene-Snimi", ex.ToString)
         End Try
@@ -63,9 +68,9 @@ Public Class classNapomene
                 Else
                     ErrorMessage(poruka)
                 End If
-                ' After a failed save, an incremental refresh brings the cache back in line with
-                ' the server.
-                ThreadPool.QueueUserWorkItem(AddressOf QueueNapomene, 2)
+                ' After a failed save, a full refresh brings the cache back in line with the
+                ' server.
+                ThreadPool.QueueUserWorkItem(AddressOf QueueNapomene, 1)
             Else
                 Try
                     ' The row is found by the key returned in vRecnum and given the ID the server
@@ -112,6 +117,7 @@ Public Class classNapomene
             End If
         Catch ex As Exception
             RV = False
+            cl.Abort()
             GlobalServiceMessage("classNapomene-Brisi", ex.ToString)
         End Try
         Return RV
