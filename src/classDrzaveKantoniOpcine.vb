@@ -73,6 +73,7 @@ Public Class classDrzaveKantoniOpcine
                 ' was never added, so there is nothing to undo for it.
                 drow.RejectChanges()
             End If
+            client.Abort()
             ModPomocneFunkcije.GlobalServiceMessage("classDrzave-SnimiDrzava", ex.ToString)
         End Try
 
@@ -95,9 +96,9 @@ Public Class classDrzaveKantoniOpcine
                 Else
                     ModPomocneFunkcije.ErrorMessage(err_str)
                 End If
-                ' On a refusal, request a delta refresh to bring the server's copy back over the
+                ' On a refusal, request a full refresh to bring the server's copy back over the
                 ' change already accepted locally.
-                ThreadPool.QueueUserWorkItem(AddressOf QueueDrzave, 2)
+                ThreadPool.QueueUserWorkItem(AddressOf QueueDrzave, 1)
             Else
                 ' The cache row still carries the key it was added under; DRZAVA_ID returns that
                 ' key and RetVal is the key the server stored. When they differ the row is
@@ -110,7 +111,7 @@ Public Class classDrzaveKantoniOpcine
                     drow.AcceptChanges()
                 End If
 
-                ModZipUnzip.WriteCacheXML_Async(cacheDrzave, "tblDrzave", Now)
+                ModZipUnzip.WriteCacheXML_Async(cacheDrzave, "tblDrzave", cacheDrzave_Datum)
             End If
         Catch ex As Exception
             ' Any failure here, including a row that is no longer cached, restarts from the disk
@@ -143,6 +144,7 @@ Public Class classDrzaveKantoniOpcine
             If Not isNew Then
                 drow.RejectChanges()
             End If
+            client.Abort()
             ModPomocneFunkcije.GlobalServiceMessage("classDrzava-SnimiKanton", ex.ToString)
         End Try
     End Function
@@ -161,7 +163,7 @@ Public Class classDrzaveKantoniOpcine
                 Else
                     ModPomocneFunkcije.ErrorMessage(err_str)
                 End If
-                ThreadPool.QueueUserWorkItem(AddressOf QueueKantoni, 2)
+                ThreadPool.QueueUserWorkItem(AddressOf QueueKantoni, 1)
             Else
                 If KANTON_ID <> RetVal Then
                     Dim drow As DataRow = cacheKantoni.Rows.Find(KANTON_ID)
@@ -171,7 +173,7 @@ Public Class classDrzaveKantoniOpcine
                     cacheKantoni.AcceptChanges()
                 End If
 
-                ModZipUnzip.WriteCacheXML_Async(cacheKantoni, "tblKantoni", Now)
+                ModZipUnzip.WriteCacheXML_Async(cacheKantoni, "tblKantoni", cacheKantoni_Datum)
             End If
         Catch ex As Exception
             ThreadPool.QueueUserWorkItem(AddressOf QueueKantoni, 0)
@@ -204,6 +206,7 @@ Public Class classDrzaveKantoniOpcine
             If Not isNew Then
                 drow.RejectChanges()
             End If
+            client.Abort()
             ModPomocneFunkcije.GlobalServiceMessage("classDrzava-SnimiGrad", ex.ToString)
         End Try
         Return Ok
@@ -224,7 +227,7 @@ Public Class classDrzaveKantoniOpcine
                 Else
                     ModPomocneFunkcije.ErrorMessage(err_str)
                 End If
-                ThreadPool.QueueUserWorkItem(AddressOf QueueGradovi, 2)
+                ThreadPool.QueueUserWorkItem(AddressOf QueueGradovi, 1)
             Else
                 If GRAD_ID <> RetVal Then
                     Dim drow As DataRow = cacheGradovi.Rows.Find(GRAD_ID)
@@ -232,7 +235,7 @@ Public Class classDrzaveKantoniOpcine
                     drow.AcceptChanges()
                 End If
 
-                ModZipUnzip.WriteCacheXML_Async(cacheGradovi, "tblGradovi", Now)
+                ModZipUnzip.WriteCacheXML_Async(cacheGradovi, "tblGradovi", cacheGradovi_Datum)
             End If
         Catch ex As Exception
             ThreadPool.QueueUserWorkItem(AddressOf QueueGradovi, 0)
@@ -277,7 +280,7 @@ Public Class classDrzaveKantoniOpcine
                     cacheDrzave.Rows.Remove(drow)
                     cacheDrzave.AcceptChanges()
                     ' The file on disk is rewritten even when the last row is removed.
-                    WriteCacheXML_Async(cacheDrzave, "tblDrzave", Now)
+                    WriteCacheXML_Async(cacheDrzave, "tblDrzave", cacheDrzave_Datum)
                 End If
 
             End If
@@ -319,7 +322,7 @@ Public Class classDrzaveKantoniOpcine
                 If drow IsNot Nothing Then
                     cacheKantoni.Rows.Remove(drow)
                     cacheKantoni.AcceptChanges()
-                    WriteCacheXML_Async(cacheKantoni, "tblKantoni", Now)
+                    WriteCacheXML_Async(cacheKantoni, "tblKantoni", cacheKantoni_Datum)
                 End If
 
             End If
@@ -360,7 +363,7 @@ Public Class classDrzaveKantoniOpcine
                 If drow IsNot Nothing Then
                     cacheGradovi.Rows.Remove(drow)
                     cacheGradovi.AcceptChanges()
-                    WriteCacheXML_Async(cacheGradovi, "tblGradovi", Now)
+                    WriteCacheXML_Async(cacheGradovi, "tblGradovi", cacheGradovi_Datum)
                 End If
 
             End If
@@ -432,7 +435,7 @@ Public Class classDrzaveKantoniOpcine
     Public Shared Sub QueueGradovi(ByVal Tip As Integer)
         ' Tip 0 loads the disk file, then syncs by delta if the file was found, otherwise by full
         ' load. Tip 1 is a full load from the server. Tip 2 is a delta since cacheGradovi_Datum.
-        ' The save callbacks call with 2 after a refused save and with 0 after a failure.
+        ' The save callbacks call with 1 after a refused save and with 0 after a failure.
         Dim c As Integer = 0
         Dim dql As String = ""
         Dim RowsChanged As Boolean = False
