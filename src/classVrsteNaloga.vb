@@ -68,7 +68,7 @@ Public Class classVrsteNaloga
                 ' reverted.
                 ThreadPool.QueueUserWorkItem(AddressOf QueueVrsteNaloga, 1)
             Else
-                WriteCacheXML_Async(cacheVrsteNaloga, "tblVrsteNaloga", Now)
+                WriteCacheXML_Async(cacheVrsteNaloga, "tblVrsteNaloga", cacheVrsteNaloga_Datum)
             End If
         Catch ex As Exception
             myService.Abort()
@@ -114,9 +114,9 @@ Public Class classVrsteNaloga
                 Dim drow As DataRow = cacheVrsteNaloga.Rows.Find(VN)
                 If drow IsNot Nothing Then cacheVrsteNaloga.Rows.Remove(drow)
                 cacheVrsteNaloga.AcceptChanges()
-                If cacheVrsteNaloga.Rows.Count > 0 Then
-                    WriteCacheXML_Async(cacheVrsteNaloga, "tblVrsteNaloga", Now)
-                End If
+                ' The file is rewritten even when the last kind is removed, stamped with the last
+                ' sync's server time.
+                WriteCacheXML_Async(cacheVrsteNaloga, "tblVrsteNaloga", cacheVrsteNaloga_Datum)
             End If
         Catch WebEx As Net.WebException
             Brisi = False
