@@ -279,4 +279,13 @@ Public Class JobsArtikliTests
         End Using
     End Sub
 
+    ' The rate of a tariff code that the company's list does not hold (K beside E and A) is 0, as for an empty list,
+    ' instead of the lookup failing.
+    <Fact>
+    Public Sub TarifeRateOfACodeNotInTheListIsZero()
+        Tarife()
+        Assert.Equal(17D, classTarife.GetTarifaPosto("E"))
+        Assert.Equal(0D, classTarife.GetTarifaPosto("K"))
+    End Sub
+
 End Class
