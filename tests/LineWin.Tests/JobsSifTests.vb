@@ -767,4 +767,21 @@ Public Class JobsSifTests
         End Using
     End Sub
 
+    ' The last remaining note deleted: the copy on disk, which a start without the server reads, holds no note any more.
+    <Fact>
+    Public Sub NapomeneLastNoteDeletedLeavesNoNoteOnDisk()
+        classNapomene.QueueNapomene(1)
+        Dim r = classNapomene.cacheNapomene.NewRow()
+        r("NAP_ID") = -1 : r("NAP_TEXT") = "Roba se ne vraca" : r("NAP_RN") = True : r("NAP_PREDRN") = False : r("NAP_Aktivno") = True
+        Assert.True(classNapomene.Snimi(True, r))
+        Assert.True(SacekajDok(Function() If(ReadCacheXML("tblNapomene")?.Rows.Count, 0) = 1))
+        classNapomene.QueueNapomene(1)
+        Assert.Equal(1, classNapomene.cacheNapomene.Rows.Count)
+        Assert.Equal(CStr(True), classNapomene.Brisi(CInt(classNapomene.cacheNapomene.Rows(0)("NAP_ID"))))
+        Assert.True(SacekajDok(Function()
+                                   Dim naDisku = ReadCacheXML("tblNapomene")
+                                   Return naDisku IsNot Nothing AndAlso naDisku.Rows.Count = 0
+                               End Function))
+    End Sub
+
 End Class
