@@ -162,10 +162,12 @@ Public Class classObjekti
             sMsg = client.Objekti_Snimi(gFirmaGUID, isNew, ID, NAZIV, NAZIV2, AKIVNO, KONTO_SKLAD, KONTO_MINI, _START, _END, _POVEZANA, BEZZURNAL)
             client.Close()
         Catch E As Net.WebException
+            client.Abort()
             GlobalServiceMessage("classObjekti-Snimi", E.ToString)
             Snimi = Nothing
             Exit Function
         Catch E As Exception
+            client.Abort()
             WarningMessage(E.ToString)
             Snimi = Nothing
             Exit Function
@@ -197,10 +199,12 @@ Public Class classObjekti
             sMsg = client.Objekti_Brisi(gFirmaGUID, Me.myOBJ_ID)
             client.Close()
         Catch E As Net.WebException
+            client.Abort()
             GlobalServiceMessage("classObjekti-Snimi", E.ToString)
             Brisi = Nothing
             Exit Function
         Catch E As Exception
+            client.Abort()
             WarningMessage(E.ToString)
             Brisi = Nothing
             Exit Function
