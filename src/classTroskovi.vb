@@ -83,6 +83,7 @@ Public Class classTroskovi
             End If
 
         Catch ex As Exception
+            ws.Abort()
             GlobalServiceMessage("classTroskovi-SnimiEnd", ex.ToString)
         End Try
 
