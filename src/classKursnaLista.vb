@@ -118,6 +118,7 @@ Public Class classKursnaLista
             ' client back through AsyncState, so it can end and close the call.
             ws.BeginImport_KursnaLista(gFirmaGUID, sret, cba, ws)
         Catch ex As Exception
+            ws.Abort()
             GlobalServiceMessage("classKursna-ImportCBBH", ex.ToString)
         End Try
     End Sub
@@ -161,17 +162,20 @@ Public Class classKursnaLista
 
         Dim cbb As New AsyncCallback(AddressOf SnimiCallBack)
         Try
-            ' Drow_DS runs before the cache is touched, so if it throws, the new row is never
-            ' added and the edits are rolled back.
-            ws.BeginSnimi_KursnaLista(gFirmaGUID, isNew, Drow_DS(drow, False), cbb, ws)
+            ' A new row enters the cache before the call, so the reply finds it. If the call
+            ' cannot be started, it is taken out again and the edits are rolled back.
             If isNew Then
                 cacheKursnaLista.Rows.Add(drow)
-            Else
+            End If
+            ws.BeginSnimi_KursnaLista(gFirmaGUID, isNew, Drow_DS(drow, False), cbb, ws)
+            If Not isNew Then
                 drow.AcceptChanges()
             End If
         Catch ex As Exception
             bret = False
+            ws.Abort()
             If Not isNew Then drow.RejectChanges()
+            If isNew AndAlso drow.RowState <> DataRowState.Detached Then cacheKursnaLista.Rows.Remove(drow)
             GlobalServiceMessage("classKursna-Snimi", ex.ToString)
         End Try
 
@@ -193,7 +197,7 @@ Public Class classKursnaLista
                 Else
                     ErrorMessage(errStr)
                 End If
-                ThreadPool.QueueUserWorkItem(New WaitCallback(AddressOf QueueKursnaLista), 2)
+                ThreadPool.QueueUserWorkItem(New WaitCallback(AddressOf QueueKursnaLista), 1)
             Else
                 ' A new row carries a temporary KL_ID until the service assigns the real one. If
                 ' no row has OldId, ch is Nothing, and the Catch below queues a refresh.
@@ -209,6 +213,7 @@ Public Class classKursnaLista
                 End If
             End If
         Catch ex As Exception
+            ws.Abort()
             ThreadPool.QueueUserWorkItem(New WaitCallback(AddressOf QueueKursnaLista), 2)
             GlobalServiceMessage("classKursna-SnimiCall", ex.ToString)
         End Try
