@@ -124,6 +124,7 @@ Partial Public Class classCjenovnik
             myCloudRefreshStream.Close()
 
         Catch ex As Exception
+            myCloudRefreshStream.Abort()
             err = ex.Message
 
         Finally
@@ -140,13 +141,17 @@ Partial Public Class classCjenovnik
             Dim bytesRead As Long = 0
             Dim n As Integer
 
-            Do
-                n = file.Read(buf, 0, 2048)
-                sFile.Write(buf, 0, n)
-                bytesRead = bytesRead + n
-            Loop Until n = 0
-            sFile.Flush()
-            sFile.Close()
+            Try
+                Do
+                    n = file.Read(buf, 0, 2048)
+                    sFile.Write(buf, 0, n)
+                    bytesRead = bytesRead + n
+                Loop Until n = 0
+                sFile.Flush()
+            Finally
+                sFile.Close()
+                file.Close()
+            End Try
             Threading.Thread.Sleep(33)
 
             Try
@@ -204,6 +209,7 @@ Partial Public Class classCjenovnik
             myCloudRefreshStream.Close()
 
         Catch ex As Exception
+            myCloudRefreshStream.Abort()
             err = ex.Message
         Finally
             Threading.Thread.Sleep(10)
@@ -219,13 +225,17 @@ Partial Public Class classCjenovnik
             Dim bytesRead As Long = 0
             Dim n As Integer
 
-            Do
-                n = file.Read(buf, 0, 2048)
-                sFile.Write(buf, 0, n)
-                bytesRead = bytesRead + n
-            Loop Until n = 0
-            sFile.Flush()
-            sFile.Close()
+            Try
+                Do
+                    n = file.Read(buf, 0, 2048)
+                    sFile.Write(buf, 0, n)
+                    bytesRead = bytesRead + n
+                Loop Until n = 0
+                sFile.Flush()
+            Finally
+                sFile.Close()
+                file.Close()
+            End Try
             Threading.Thread.Sleep(10)
 
             Try
@@ -279,6 +289,7 @@ Partial Public Class classCjenovnik
             myCloudRefreshStream.Close()
 
         Catch ex As Exception
+            myCloudRefreshStream.Abort()
             err = ex.Message
 
         Finally
@@ -295,13 +306,17 @@ Partial Public Class classCjenovnik
             Dim bytesRead As Long = 0
             Dim n As Integer
 
-            Do
-                n = file.Read(buf, 0, 2048)
-                sFile.Write(buf, 0, n)
-                bytesRead = bytesRead + n
-            Loop Until n = 0
-            sFile.Flush()
-            sFile.Close()
+            Try
+                Do
+                    n = file.Read(buf, 0, 2048)
+                    sFile.Write(buf, 0, n)
+                    bytesRead = bytesRead + n
+                Loop Until n = 0
+                sFile.Flush()
+            Finally
+                sFile.Close()
+                file.Close()
+            End Try
             Threading.Thread.Sleep(10)
 
             ds = Unzip_SlobodniFajl_U_DS(fajlFullPath)
@@ -344,6 +359,7 @@ Partial Public Class classCjenovnik
             myCloudRefreshStream.Close()
 
         Catch ex As Exception
+            myCloudRefreshStream.Abort()
 
             If TableName <> "tblSkladCijene_Jedan" Then
                 WarningMessage(TableName)
@@ -366,13 +382,17 @@ Partial Public Class classCjenovnik
             Dim bytesRead As Long = 0
             Dim n As Integer
 
-            Do
-                n = file.Read(buf, 0, 2048)
-                sFile.Write(buf, 0, n)
-                bytesRead = bytesRead + n
-            Loop Until n = 0
-            sFile.Flush()
-            sFile.Close()
+            Try
+                Do
+                    n = file.Read(buf, 0, 2048)
+                    sFile.Write(buf, 0, n)
+                    bytesRead = bytesRead + n
+                Loop Until n = 0
+                sFile.Flush()
+            Finally
+                sFile.Close()
+                file.Close()
+            End Try
             Threading.Thread.Sleep(10)
 
             ds = Unzip_SlobodniFajl_U_DS(fajlFullPath)
@@ -414,6 +434,7 @@ Partial Public Class classCjenovnik
             myCloudRefreshStream.Close()
 
         Catch ex As Exception
+            myCloudRefreshStream.Abort()
 
             If TableName <> "tblSkladCijene" Then
                 WarningMessage(TableName)
@@ -438,13 +459,17 @@ Partial Public Class classCjenovnik
             Dim bytesRead As Long = 0
             Dim n As Integer
 
-            Do
-                n = file.Read(buf, 0, 2048)
-                sFile.Write(buf, 0, n)
-                bytesRead = bytesRead + n
-            Loop Until n = 0
-            sFile.Flush()
-            sFile.Close()
+            Try
+                Do
+                    n = file.Read(buf, 0, 2048)
+                    sFile.Write(buf, 0, n)
+                    bytesRead = bytesRead + n
+                Loop Until n = 0
+                sFile.Flush()
+            Finally
+                sFile.Close()
+                file.Close()
+            End Try
             Threading.Thread.Sleep(10)
 
             ds = Unzip_SlobodniFajl_U_DS(fajlFullPath)
@@ -594,6 +619,7 @@ Partial Public Class classCjenovnik
             myCloudRefreshStream.Close()
             OK_povlacenje = True
         Catch ex As Exception
+            myCloudRefreshStream.Abort()
 
             ' A TableName that differs from the one sent is shown to the user. The unchanged name
             ' is not reported.
@@ -626,19 +652,23 @@ Partial Public Class classCjenovnik
             Dim bytesRead As Long = 0
             Dim n As Integer
 
-            Do
-                n = file.Read(buf, 0, 2048)
-                sFile.Write(buf, 0, n)
-                bytesRead = bytesRead + n
-            Loop Until n = 0
-            sFile.Flush()
-            sFile.Close()
+            Try
+                Do
+                    n = file.Read(buf, 0, 2048)
+                    sFile.Write(buf, 0, n)
+                    bytesRead = bytesRead + n
+                Loop Until n = 0
+                sFile.Flush()
+            Finally
+                sFile.Close()
+                file.Close()
+            End Try
             Threading.Thread.Sleep(10)
 
             ds = Unzip_SlobodniFajl_U_DS(fajlFullPath)
 
 
-            If ds IsNot Nothing Then
+            If ds IsNot Nothing AndAlso ds.Tables.Contains("tblSkladCijene") Then
                 If ds.Tables.Contains("tblSkladCijene") Then
                     ' The full cache is keyed on warehouse plus item code, matching the ident
                     ' columns used for incremental requests.
