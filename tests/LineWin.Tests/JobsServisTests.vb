@@ -488,4 +488,24 @@ Public Class JobsServisTests
         End Using
     End Sub
 
+    ' A service work order's "new issue slip" button while the program works offline: no number is to be had, so the
+    ' field stays empty instead of showing "000001" as if the server had given it.
+    <Fact>
+    Public Sub RadniNalogServisaOffersNoSlipNumberOffline()
+        Using f = Glavna()
+            Dim n = Pokreni(Of RadniNalogServisaForm)(f, f.rpVP, f.btnVPRNServisa)
+            Assert.True(SacekajDok(Function() n.GCZag.DataSource IsNot Nothing AndAlso n.btnNovoZaglavlje.Enabled))
+            Klik(n.btnNovoZaglavlje)
+            n.LookUpSkladistaNa.EditValue = 1S
+            gOnlineOffLine = 0
+            Try
+                Klik(n.btnNovaIzdatnica)
+            Finally
+                gOnlineOffLine = 1
+            End Try
+            Assert.Equal("", n.txtBrojIzdatnice.Text)
+            n.Close()
+        End Using
+    End Sub
+
 End Class
