@@ -108,6 +108,7 @@ Public Class classPlateOsnovice
                 BrisiIzSifrarnika = True
             End If
         Catch ex As Exception
+            CPC.Abort()
             GlobalServiceMessage("classObracunPlata-BrisiIzSifraniraka", ex.ToString)
         End Try
 
