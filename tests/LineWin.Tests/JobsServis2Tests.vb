@@ -424,4 +424,22 @@ Public Class JobsServis2Tests
         End Using
     End Sub
 
+    ' A work order's line kept without a kind of service (SES_VRSTASERVISAID empty) lists, as SVNaloziForm shows the
+    ' order's lines, with the name of kind 0 and no message.
+    <Fact>
+    Public Sub SVNaloziLineWithoutAKindOfServiceListsWithKindZerosName()
+        Dim t As New DataTable("DT")
+        For Each k In {"SES_ID", "SEZ_ID", "SES_VRSTASERVISAID"}
+            t.Columns.Add(k, GetType(Integer))
+        Next
+        t.Columns.Add("SES_SIFRA")
+        t.Rows.Add(-1, 7, DBNull.Value, "D1")
+        Dim ds As New DataSet("DS")
+        ds.Tables.Add(t)
+        classServisiVozila.Nalozi_SaveSta(-1, ds)
+        Dim stavke As DataSet = Nothing
+        Assert.Equal(0, ZatvoriPoruke(Sub() stavke = classServisiVozila.Nalozi_PopulateGrid_Sta(7)))
+        Assert.Equal(modPomocneFunkcije.LR(2982), CStr(stavke.Tables(0).Rows(0)("VRSTASERVISA")))
+    End Sub
+
 End Class
