@@ -100,10 +100,12 @@ Public Class classVirmani
         blEntity.ClientCredentials.UserName.Password = gAutoLoginPassword
         blEntity.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudAlati"))
         Try
-            ' The async call is started but not awaited. The Catch only sees errors raised while
-            ' starting it, and the service's outcome is not reported here.
-            blEntity.Virmani_OsvjeziSelektovaneAsync(gFirmaGUID, nizIDova)
+            ' Waits for the service, so the export that follows works on the sent selection. The
+            ' Catch reports errors raised by the service.
+            blEntity.Virmani_OsvjeziSelektovane(gFirmaGUID, nizIDova)
+            blEntity.Close()
         Catch ex As Exception
+            blEntity.Abort()
             GlobalServiceMessage("classVirmani-OsvjeziSelektovane", ex.ToString)
         End Try
     End Sub
@@ -214,7 +216,7 @@ Public Class classVirmani
         Catch ex As Exception
             WarningMessage(ex.ToString)
         Finally
-            blEntity.Close()
+            If blEntity.State = System.ServiceModel.CommunicationState.Faulted Then blEntity.Abort() Else blEntity.Close()
         End Try
     End Function
 
