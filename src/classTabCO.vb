@@ -220,7 +220,6 @@ Public Class classTabCO
             request.Headers.Add(System.Net.HttpRequestHeader.Authorization, "Bearer " & tabCOImamToken)
             request.ContentType = "application/json"
             uspjehPrijava = KopirajNaServer(ms, request.GetRequestStream())
-            uspjehPrijava = True
 
         Catch ex As Exception
             uspjehPrijava = False
@@ -323,7 +322,6 @@ Public Class classTabCO
             request.Headers.Add(System.Net.HttpRequestHeader.Authorization, "Bearer " & tabCOImamToken)
             request.ContentType = "application/json"
             uspjehPrijava = KopirajNaServer(ms, request.GetRequestStream())
-            uspjehPrijava = True
 
         Catch ex As Exception
             uspjehPrijava = False
