@@ -50,6 +50,7 @@ Public Class clsZatvaranjeStavki
 
             End If
         Catch ex As Exception
+            AnaliticClient.Abort()
             If ex.ToString.Contains("Ne može se urediti tablica računa") Then
                 ErrorMessage("Ne može se urediti tablica računa i veza između finansija i robnog." & vbNewLine & _
                             "Postoje računi sa istim brojem za jednog partnera i dalja obrada nije moguća.")
@@ -90,6 +91,7 @@ Public Class clsZatvaranjeStavki
             ' sMsgW is not passed to the call above, so it is still empty here.
             If Not String.IsNullOrWhiteSpace(sMsgW) Then WarningMessage(sMsgW)
         Catch ex As Exception
+            AnaliticClient.Abort()
             GlobalServiceMessage("clsZatvaranjeStavki-AnalizaRizika", ex.ToString)
         End Try
 
@@ -162,6 +164,7 @@ Public Class clsZatvaranjeStavki
             ZaklClient.Close()
             If Not String.IsNullOrWhiteSpace(sMsgW) Then WarningMessage(sMsgW)
         Catch ex As Exception
+            ZaklClient.Abort()
             GlobalServiceMessage("clsZatvaranjeStavki-PopulateGridPartnera", ex.ToString)
         End Try
 
@@ -200,6 +203,7 @@ Public Class clsZatvaranjeStavki
             ZaklClient.Close()
             If Not String.IsNullOrWhiteSpace(sMsgW) Then WarningMessage(sMsgW)
         Catch ex As Exception
+            ZaklClient.Abort()
             GlobalServiceMessage("clsZatvaranjeStavki-PopulateRacunaGrid", ex.ToString)
         End Try
 
@@ -225,6 +229,7 @@ Public Class clsZatvaranjeStavki
             ZaklClient.Close()
             If Not String.IsNullOrWhiteSpace(sMsgW) Then WarningMessage(sMsgW)
         Catch ex As Exception
+            ZaklClient.Abort()
             GlobalServiceMessage("clsZatvaranjeStavki-PopulateVezanih", ex.ToString)
         End Try
 
@@ -253,6 +258,7 @@ Public Class clsZatvaranjeStavki
             ZaklClient.Close()
             If Not String.IsNullOrWhiteSpace(sMsgW) Then WarningMessage(sMsgW)
         Catch ex As Exception
+            ZaklClient.Abort()
             GlobalServiceMessage("clsZatvaranjeStavki-POpulateSlobodnih", ex.ToString)
         End Try
 
@@ -307,6 +313,7 @@ Public Class clsZatvaranjeStavki
             ZaklClient.Close()
 
         Catch ex As Exception
+            ZaklClient.Abort()
             GlobalServiceMessage("clsZatvaranjeStavki-SplitUplate", ex.ToString)
         End Try
 
