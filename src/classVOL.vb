@@ -92,6 +92,7 @@ Public Class classVOL
             oSolreRelServiceClient.Close()
             oTable.PrimaryKey = New DataColumn() {oTable.Columns("VS_ID")}
         Catch ex As Exception
+            oSolreRelServiceClient.Abort()
             oTable = Nothing
             GlobalServiceMessage("classVOL-PopulateGridSta", ex.ToString)
         End Try
@@ -153,6 +154,7 @@ Public Class classVOL
                 GlobalServiceMessage("classVOL-SnimiZag", Msg)
             End If
         Catch ex As Exception
+            oSolreRelServiceClient.Abort()
             result = 0
             GlobalServiceMessage("classVOL-SnimiZag", ex.ToString)
         End Try
@@ -198,6 +200,7 @@ Public Class classVOL
                 GlobalServiceMessage("classVOL-SnimiSta", Msg)
             End If
         Catch ex As Exception
+            oSolreRelServiceClient.Abort()
             result = 0
             GlobalServiceMessage("classVOL-SnimiSta", ex.ToString)
         End Try
@@ -220,6 +223,7 @@ Public Class classVOL
             oTable = oSolreRelServiceClient.VOL_LoadZAG(gFirmaGUID, ZagID).Tables(0)
             oSolreRelServiceClient.Close()
         Catch ex As Exception
+            oSolreRelServiceClient.Abort()
             oTable = Nothing
             GlobalServiceMessage("classVOL-LoadZAG", ex.ToString)
         End Try
@@ -241,6 +245,7 @@ Public Class classVOL
             oTable = oSolreRelServiceClient.VOL_LoadSTA(gFirmaGUID, StaID).Tables(0)
             oSolreRelServiceClient.Close()
         Catch ex As Exception
+            oSolreRelServiceClient.Abort()
             oTable = Nothing
             GlobalServiceMessage("classVOL-LoadSta", ex.ToString)
         End Try
@@ -262,6 +267,7 @@ Public Class classVOL
             oSolreRelServiceClient.VOL_BrisiZAG(gFirmaGUID, ZagID)
             oSolreRelServiceClient.Close()
         Catch ex As Exception
+            oSolreRelServiceClient.Abort()
             GlobalServiceMessage("classVOL-BrisiZAG", ex.ToString)
         End Try
     End Sub
@@ -280,6 +286,7 @@ Public Class classVOL
             oSolreRelServiceClient.VOL_BrisiSTA(gFirmaGUID, StaID)
             oSolreRelServiceClient.Close()
         Catch ex As Exception
+            oSolreRelServiceClient.Abort()
             GlobalServiceMessage("classVOL-BrisiSTA", ex.ToString)
         End Try
     End Sub
@@ -315,6 +322,7 @@ Public Class classVOL
                                                            , KontoTrPR)
             oSolreRelServiceClient.Close()
         Catch ex As Exception
+            oSolreRelServiceClient.Abort()
             GlobalServiceMessage("classVOL-PrijedlogKonta", ex.ToString)
         End Try
     End Sub
@@ -339,6 +347,7 @@ Public Class classVOL
                 GlobalServiceMessage("classVOL-FinNalog", Msg)
             End If
         Catch ex As Exception
+            oSolreRelServiceClient.Abort()
             GlobalServiceMessage("classVOL-FinNalog", ex.ToString)
         End Try
     End Sub
@@ -362,6 +371,7 @@ Public Class classVOL
                 GlobalServiceMessage("classVOL-FinNalog_PelriTec", Msg)
             End If
         Catch ex As Exception
+            oSolreRelServiceClient.Abort()
             GlobalServiceMessage("classVOL-FinNalog_PelriTec", ex.ToString)
         End Try
     End Sub
@@ -385,6 +395,7 @@ Public Class classVOL
                 GlobalServiceMessage("classVOL-FinNalog_PelriTec_Prijenos", Msg)
             End If
         Catch ex As Exception
+            oSolreRelServiceClient.Abort()
             GlobalServiceMessage("classVOL-FinNalog_PelriTec_Prijenos", ex.ToString)
         End Try
     End Sub
