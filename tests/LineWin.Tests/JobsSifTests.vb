@@ -784,4 +784,17 @@ Public Class JobsSifTests
                                End Function))
     End Sub
 
+    ' The chart's last account deleted (classKonta.Brisi, as KontniPlanForm deletes it): the cache file is written again
+    ' without it, so a load from the file (QueueKonta 3, as a start offline reads it) does not bring it back.
+    <Fact>
+    Public Sub KontaTheLastAccountDeletedStaysOutOfTheCacheFile()
+        classKonta.QueueKonta(1)
+        Konto("2020", "Kupci u zemlji")
+        Assert.True(SacekajDok(Function() If(modZipUnzip.ReadCacheXML("tblKonta")?.Select("K_KONTO = '2020'").Length, 0) = 1))
+        Assert.True(classKonta.Brisi("2020"))
+        Sacekaj()
+        classKonta.QueueKonta(3)
+        Assert.Null(classKonta.cacheKonta.Rows.Find("2020"))
+    End Sub
+
 End Class
