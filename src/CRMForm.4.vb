@@ -473,6 +473,7 @@ Partial Public Class CRMForm
     Private Sub _TaskCallBack(ByVal ID As String, ByVal isNew As Boolean)
         '---- CRM_ID, TIPNAZIV, VR_NAZIV, CRM_SIFRA, CRM_SERBR, CRM_DATUM, CRM_NAPOMENA, USERNAME, STATUSNAZIV, CRM_OTACID, CRM_DDC, P_NAZIV
         Dim theDataRow As DataRow = classCRM.CRM_TaskGetRow(ID)
+        If theDataRow Is Nothing Then Exit Sub
 
         Dim r As DataRow
 
