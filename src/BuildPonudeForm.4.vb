@@ -553,6 +553,7 @@ Partial Public Class BuildPonudeForm
         zagID = GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colPonuda)
 
         dr = classBuildPonudeZag.LoadPonuda(zagID)
+        If dr Is Nothing Then Exit Sub
 
 
         'ZAGLAVLJE
