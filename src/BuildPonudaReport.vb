@@ -83,6 +83,7 @@ Public Class BuildPonudaReport
 
 
         Dim red As DataRow = classBuildPonudeZag.LoadPonuda(MyPonudaID)
+        If red Is Nothing Then Exit Sub
 
         ' CStr throws on DBNull, so PON_NAZIV and PON_NAPOMENA must be filled for the offer.
         txtTitle.Text = CStr(red("PON_NAZIV"))
