@@ -14,6 +14,7 @@ Public Class BuildDinPlanReport
 
     Private Sub Resursi()
         Dim rw As DataRow = classBuildPonudeZag.LoadPonuda(MyPonudaID)
+        If rw Is Nothing Then Exit Sub
         txtTitle.Text = rw("PON_NAZIV")
         txtCopyRight.Text = My.Application.Info.Copyright
 
