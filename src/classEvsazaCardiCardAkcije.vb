@@ -155,6 +155,7 @@ Public Class classEvsazaCardGrupe
             ds = ws.DajGrupeKartica(ModConstants.gFirmaGUID)
             ws.Close()
         Catch ex As Exception
+            ws.Abort()
             sError = ex.Message
         End Try
 
@@ -207,6 +208,7 @@ Public Class classEvsazaCardGrupe
                 WarningMessage(sError)
             End If
         Catch ex As Exception
+            WS.Abort()
             snimiRez = -1
             GlobalServiceMessage("classEvsazaCardGrupe-Snimi", ex.ToString)
         End Try
@@ -258,6 +260,7 @@ Public Class classEvsazaCardGrupe
                 End If
             End If
         Catch ex As Exception
+            ws.Abort()
             iret = False
             GlobalServiceMessage("classEvsazaCardGrupe-Brisi", ex.ToString)
         End Try
@@ -313,6 +316,7 @@ Public Class classEvsazaCardAkcije
                 WarningMessage(sError)
             End If
         Catch ex As Exception
+            WS.Abort()
             snimiRez = -1
             GlobalServiceMessage("classEvsazaCardAkcije-SnimiNova", ex.ToString)
         End Try
@@ -337,6 +341,7 @@ Public Class classEvsazaCardAkcije
                 WarningMessage(sError)
             End If
         Catch ex As Exception
+            WS.Abort()
             snimiRez = -1
             GlobalServiceMessage("classEvsazaCardAkcije-SnimiIzmjena", ex.ToString)
         End Try
@@ -360,6 +365,7 @@ Public Class classEvsazaCardAkcije
             ds = ws.DajSpecijalneAkcije(ModConstants.gFirmaGUID)
             ws.Close()
         Catch ex As Exception
+            ws.Abort()
             sError = ex.Message
         End Try
 
@@ -418,6 +424,7 @@ Public Class classEvsazaCardAkcije
                 ErrorMessage(sError)
             End If
         Catch ex As Exception
+            ws.Abort()
             iret = False
             GlobalServiceMessage("classEvsazaCardAkcije-Brisi", ex.ToString)
         End Try
