@@ -63,11 +63,13 @@ Public Class classEvents
             If sMsg <> String.Empty Then Call modPomocneFunkcije.WarningMessage(sMsg)
 
         Catch Ex As Net.WebException
+            oProxyWS.Abort()
 
             Call GlobalServiceMessage("classEvent-PopulateGrid", Ex.ToString)
             dsData = Nothing
             Exit Function
         Catch ex As Exception
+            oProxyWS.Abort()
             dsData = Nothing
             Call modPomocneFunkcije.WarningMessage(sMsg & " " & ex.ToString)
             Exit Function
@@ -94,10 +96,12 @@ Public Class classEvents
             res = oProxyWS.Events_Snimi(gFirmaGUID, isNew, ID, ObjekatID, Naziv, OdDat, DoDat, Napomena, Aktivno, Boja)
             oProxyWS.Close()
         Catch Ex As Net.WebException
+            oProxyWS.Abort()
             Call GlobalServiceMessage("classEvent-Snimi", Ex.ToString)
             res = 0
             Exit Function
         Catch ex As Exception
+            oProxyWS.Abort()
             res = 0
             Call modPomocneFunkcije.WarningMessage(ex.ToString)
             Exit Function
@@ -124,11 +128,13 @@ Public Class classEvents
             If sMsg <> String.Empty Then Call modPomocneFunkcije.WarningMessage(sMsg)
 
         Catch Ex As Net.WebException
+            oProxyWS.Abort()
 
             Call GlobalServiceMessage("classEvent-Brisi", Ex.ToString)
             lOK = Nothing
             Exit Function
         Catch ex As Exception
+            oProxyWS.Abort()
             lOK = Nothing
             Call modPomocneFunkcije.WarningMessage(sMsg & " " & ex.ToString)
             Exit Function
