@@ -137,7 +137,7 @@ Public Class colEvsazaCardPopusti
 
     Default Public ReadOnly Property Item(ByVal Key As Integer) As classEvsazaCardPopusti
         Get
-            Return CType(myCol.Item(Key), classEvsazaCardPopusti)
+            Return CType(myCol.Item(CStr(Key)), classEvsazaCardPopusti)
         End Get
     End Property
 
