@@ -401,7 +401,7 @@ Partial Public Class classArtikal
                 Dim row As DataRow = cacheArtikli.Rows.Find(Sifra)
                 If row IsNot Nothing Then cacheArtikli.Rows.Remove(row)
                 cacheArtikli.AcceptChanges()
-                If cacheArtikli.Rows.Count > 0 Then WriteCacheXML_Async(cacheArtikli, "tblArtikli", Now)
+                WriteCacheXML_Async(cacheArtikli, "tblArtikli", Now)
             End If
         Catch ex As Exception
             RV = False
