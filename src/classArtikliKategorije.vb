@@ -163,7 +163,7 @@ Public Class classArtikliKategorije
                 Dim row As DataRow = cacheGrupeArtikala.Rows.Find(Grupa)
                 If row IsNot Nothing Then cacheGrupeArtikala.Rows.Remove(row)
                 cacheGrupeArtikala.AcceptChanges()
-                If cacheGrupeArtikala.Rows.Count > 0 Then WriteCacheXML_Async(cacheGrupeArtikala, "tblArtGrupe", Now)
+                WriteCacheXML_Async(cacheGrupeArtikala, "tblArtGrupe", Now)
             End If
         Catch ex As Exception
             res = ex.Message
