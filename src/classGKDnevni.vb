@@ -147,7 +147,7 @@ Partial Public Class classGKDnevni
                 Dim row As DataRow = cacheSchema.Rows.Find(ID)
                 If row IsNot Nothing Then cacheSchema.Rows.Remove(row)
                 cacheSchema.AcceptChanges()
-                If cacheSchema.Rows.Count > 0 Then WriteCacheXML_Async(cacheSchema, "tblSheme", Now)
+                WriteCacheXML_Async(cacheSchema, "tblSheme", Now)
             End If
         Catch ex As Exception
             RV = False
