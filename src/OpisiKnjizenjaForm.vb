@@ -403,11 +403,8 @@ Public Class OpisiKnjizenjaForm
                 Dim row As DataRow = classOpisiKnjizenja.cacheOpisi.Rows.Find(myID)
                 If row IsNot Nothing Then classOpisiKnjizenja.cacheOpisi.Rows.Remove(row)
                 classOpisiKnjizenja.cacheOpisi.AcceptChanges()
-                ' The cache file is rewritten only while rows remain, so deleting the last entry
-                ' leaves the file on disk as it was.
-                If classOpisiKnjizenja.cacheOpisi.Rows.Count > 0 Then
-                    WriteCacheXML_Async(classOpisiKnjizenja.cacheOpisi, "tblOpisi", Now)
-                End If
+                ' The cache file is rewritten, even when the last entry is deleted.
+                WriteCacheXML_Async(classOpisiKnjizenja.cacheOpisi, "tblOpisi", Now)
 
                 ' Focus moves to the row above the deleted one. When row 0 was deleted, the focus
                 ' is left to the grid.
