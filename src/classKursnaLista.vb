@@ -252,9 +252,7 @@ Public Class classKursnaLista
                 ' A row already missing from the cache is not an error.
                 If Not ch Is Nothing Then cacheKursnaLista.Rows.Remove(ch)
                 cacheKursnaLista.AcceptChanges()
-                If cacheKursnaLista.Rows.Count > 0 Then
-                    WriteCacheXML_Async(cacheKursnaLista, "tblKursnaLista", Now)
-                End If
+                WriteCacheXML_Async(cacheKursnaLista, "tblKursnaLista", Now)
             End If
         Catch ex As Exception
             bret = False
