@@ -214,15 +214,13 @@ Public Class classSSSifrarnik
                 End If
                 ThreadPool.QueueUserWorkItem(AddressOf QueueStalna, 2)
             Else
-                ' Only after the server confirms is the row removed locally. The file is not
-                ' rewritten if the table is now empty.
+                ' Only after the server confirms is the row removed locally. The file is
+                ' rewritten, even when the table is now empty.
                 Dim foundRow As DataRow = cacheStalna.Rows.Find(Sifra)
                 If foundRow IsNot Nothing Then
                     cacheStalna.Rows.Remove(foundRow)
                     cacheStalna.AcceptChanges()
-                    If cacheStalna.Rows.Count > 0 Then
-                        WriteCacheXML_Async(cacheStalna, "tblStalnaSredstva", Now)
-                    End If
+                    WriteCacheXML_Async(cacheStalna, "tblStalnaSredstva", Now)
                 End If
             End If
         Catch ex As Exception
