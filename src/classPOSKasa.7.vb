@@ -370,16 +370,7 @@ Partial Public Class classPOSKasa
 
     Private Shared Sub ZatvoriKlijenta(ByVal Klijent As System.ServiceModel.ICommunicationObject)
         Try
-            Klijent.BeginClose(AddressOf ZatvoriKlijentaKraj, Klijent)
-        Catch
-            Klijent.Abort()
-        End Try
-    End Sub
-
-    Private Shared Sub ZatvoriKlijentaKraj(ByVal ar As IAsyncResult)
-        Dim Klijent As System.ServiceModel.ICommunicationObject = DirectCast(ar.AsyncState, System.ServiceModel.ICommunicationObject)
-        Try
-            Klijent.EndClose(ar)
+            Klijent.Close()
         Catch
             Klijent.Abort()
         End Try
