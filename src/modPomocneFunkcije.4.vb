@@ -383,8 +383,6 @@ Partial Module modPomocneFunkcije
                 myadpter.Fill(Dt)
             End Using
 
-
-
             Import_CSV_DT = Dt
         Else
             MsgBox("File Does Not Exist")
