@@ -453,8 +453,8 @@ Partial Public Class ArtikliForm
             With CType(GCSklad.FocusedView, ColumnView)
                 ' Each active warehouse gets a price cache row and a stored link. Their IDs are
                 ' joined with "|", for example "1|4|7".
-                Dim nOLD_GWI As Integer = .RowCount - 1
-                For I = 0 To nOLD_GWI
+                Dim zadnjiRed As Integer = .RowCount - 1
+                For I = 0 To zadnjiRed
 
                     If .GetRowCellValue(I, "SKL_AKTIVNO") Then
 
