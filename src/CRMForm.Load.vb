@@ -35,8 +35,8 @@ Partial Public Class CRMForm
             ' The loop only checks that the passed partner is in the grid; LocateByValue then
             ' gives the row handle to select, and Exit For stops after the first match.
             For i = 0 To GVPartneri.RowCount - 1
-                Dim minFK As Object = GVPartneri.GetRowCellValue(i, colP_SIFRA)
-                If minFK = MyPartnerProsljedjeni Then
+                Dim sifraPartnera As Object = GVPartneri.GetRowCellValue(i, colP_SIFRA)
+                If sifraPartnera = MyPartnerProsljedjeni Then
 
                     Dim RowHandle As Integer = GVPartneri.LocateByValue(0, colP_SIFRA, MyPartnerProsljedjeni)
                     If RowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then

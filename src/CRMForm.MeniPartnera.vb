@@ -609,12 +609,12 @@ Partial Public Class CRMForm
         ' Returns when the view is empty or when no data row is focused, which covers negative
         ' handles.
         If view.RowCount = 0 OrElse view.FocusedRowHandle < 0 Then Return
-        Dim aids As String
-        aids = NullToPrazno(view.GetRowCellValue(view.FocusedRowHandle, cotCRM_DDC))
-        If aids <> "" Then
+        Dim ddc As String
+        ddc = NullToPrazno(view.GetRowCellValue(view.FocusedRowHandle, cotCRM_DDC))
+        If ddc <> "" Then
             ' CRM_DDC holds the document reference handed to the document manager. An empty value
             ' opens nothing.
-            classDocumentManager.Open(aids)
+            classDocumentManager.Open(ddc)
         End If
     End Sub
     Private Sub cm_Tasks_DM_Brisi_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cm_Tasks_DM_Brisi.Click
