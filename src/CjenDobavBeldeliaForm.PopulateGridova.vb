@@ -206,12 +206,12 @@ Partial Public Class CjenDobavBeldeliaForm
 #Region "cmComboTekst"
 
     Private Sub cm_Opening(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cm.Opening
-        Dim moja As String
+        Dim cdSifra As String
         Dim cControl As ColumnView = GControl.FocusedView
-        moja = NullToPrazno(Convert.ToString(cControl.GetRowCellValue(cControl.FocusedRowHandle, colCD_SIFRA)))
+        cdSifra = NullToPrazno(Convert.ToString(cControl.GetRowCellValue(cControl.FocusedRowHandle, colCD_SIFRA)))
         ' Linking and unlinking are available only when gOnlineOffLine is 1.
         If gOnlineOffLine = 1 Then
-            If moja = "" Then
+            If cdSifra = "" Then
                 cm_SetovanjeArtikla.Enabled = False
                 cm_UparivanjeSifre.Enabled = True
                 cm_RazduziParSifri.Enabled = False
@@ -220,7 +220,7 @@ Partial Public Class CjenDobavBeldeliaForm
                 cm_SetovanjeArtikla.Enabled = True
                 cm_UparivanjeSifre.Enabled = False
                 cm_RazduziParSifri.Enabled = True
-                cm_RazduziParSifri.Text = LR(3109) & " " & moja
+                cm_RazduziParSifri.Text = LR(3109) & " " & cdSifra
             End If
         Else
             cm_SetovanjeArtikla.Enabled = False
