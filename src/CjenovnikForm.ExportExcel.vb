@@ -213,11 +213,11 @@ Partial Public Class CjenovnikForm
                     ' Setting the key fails if SIFRA holds duplicates. Find also needs SKC_SIFRA
                     ' values of the same type as SIFRA.
                     dtStanje.PrimaryKey = New DataColumn() {dtStanje.Columns("SIFRA")}
-                    Dim sofri As DataRow
+                    Dim redStanja As DataRow
                     For i = 0 To dt.Rows.Count - 1
-                        sofri = dtStanje.Rows.Find(dt.Rows(i)("SKC_SIFRA"))
-                        If sofri IsNot Nothing Then
-                            dt.Rows(i)("STANJE") = FMDec(CDec(sofri("STANJE")), gK)
+                        redStanja = dtStanje.Rows.Find(dt.Rows(i)("SKC_SIFRA"))
+                        If redStanja IsNot Nothing Then
+                            dt.Rows(i)("STANJE") = FMDec(CDec(redStanja("STANJE")), gK)
                         Else
                             ' An article missing from the stock result gets a formatted zero, so
                             ' STANJE is never left DBNull.
@@ -371,17 +371,17 @@ Partial Public Class CjenovnikForm
                 bcm.Show()
             Case 29 'lorneTra EDI
                 Dim dtLornetraEDI As New DataTable("Export")
-                Dim deklaVel As Boolean = True
+                Dim saLagerom As Boolean = True
                 ShowYesNo("Da li želite export lagera?", "Ukoliko ne radite export lagera exportovat će se samo artikli.", "lorneTra EDI", False)
                 ' No exports articles only and sends as SIK2. Yes exports stock and sends as SIK1.
                 If gYesNo = 0 Then
-                    deklaVel = False
+                    saLagerom = False
                     dtLornetraEDI = classCjenovnik.ExportArtikalIzCjenovnikaZaSIKComputers(GView.GetRowCellValue(GView.FocusedRowHandle, colSKC_SKLADISTE))
                 Else
                     dtLornetraEDI = classCjenovnik.ExportCjenovnikZaSIKComputers(GView.GetRowCellValue(GView.FocusedRowHandle, colSKC_SKLADISTE))
                 End If
                 Dim f As New ValtatraExcelForm
-                If deklaVel Then
+                If saLagerom Then
                     f.myPosiljalac = "SIK1"
                 Else
                     f.myPosiljalac = "SIK2"

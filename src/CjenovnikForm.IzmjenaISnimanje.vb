@@ -319,43 +319,43 @@ Partial Public Class CjenovnikForm
 
 #Region " Snimi "
     Private Sub Snimi()
-        Dim sngNEWart As DataRow
+        Dim redCijene As DataRow
         ' The key order must match the cache's primary key: warehouse first, then item code.
-        sngNEWart = classCjenovnik.cacheSkladCijene.Rows.Find(New Object() {clCjenovnik.Skladiste, clCjenovnik.Sifra})
+        redCijene = classCjenovnik.cacheSkladCijene.Rows.Find(New Object() {clCjenovnik.Skladiste, clCjenovnik.Sifra})
         ' Accepting the row first means that after these assignments its RowState is Modified and
         ' its original values are the ones before this edit.
-        sngNEWart.AcceptChanges()
-        sngNEWart("SKC_NC") = ceNC.EditValue
-        sngNEWart("SKC_CIJENABEZ") = ceCijenaBez.EditValue
-        sngNEWart("SKC_CIJENASA") = ceCijenaSa.EditValue
-        sngNEWart("SKC_MINKOL") = ceMinKol.EditValue
-        sngNEWart("SKC_MAXKOL") = ceMaxKol.EditValue
+        redCijene.AcceptChanges()
+        redCijene("SKC_NC") = ceNC.EditValue
+        redCijene("SKC_CIJENABEZ") = ceCijenaBez.EditValue
+        redCijene("SKC_CIJENASA") = ceCijenaSa.EditValue
+        redCijene("SKC_MINKOL") = ceMinKol.EditValue
+        redCijene("SKC_MAXKOL") = ceMaxKol.EditValue
         If deAtraktivanOd.EditValue = Nothing Then
-            sngNEWart("SKC_ATRAKTIVANOD") = DBNull.Value
+            redCijene("SKC_ATRAKTIVANOD") = DBNull.Value
         Else
-            sngNEWart("SKC_ATRAKTIVANOD") = PraznoToNothing(deAtraktivanOd.EditValue)
+            redCijene("SKC_ATRAKTIVANOD") = PraznoToNothing(deAtraktivanOd.EditValue)
         End If
         If deAtraktivanDo.EditValue = Nothing Then
-            sngNEWart("SKC_ATRAKTIVANDO") = DBNull.Value
+            redCijene("SKC_ATRAKTIVANDO") = DBNull.Value
         Else
-            sngNEWart("SKC_ATRAKTIVANDO") = PraznoToNothing(deAtraktivanDo.EditValue)
+            redCijene("SKC_ATRAKTIVANDO") = PraznoToNothing(deAtraktivanDo.EditValue)
         End If
-        sngNEWart("SKC_OPIS") = txtOpis.Text
-        sngNEWart("SKC_AKTIVNO") = ceAktivno.Checked
-        sngNEWart("SKC_HAPPYHOUR") = BooleanUBit(ceHappyHour.Checked)
-        sngNEWart("SKC_WEB_IDE") = ceDozvoljeniUlazi.Checked
-        sngNEWart("SKC_POS_APOTEKACIJENABEZ") = ceApotekaCijenaBez.EditValue
-        sngNEWart("SKC_POS_UDIOZAVODA") = ceudioZavoda.EditValue
-        sngNEWart("SKC_MINMARZA") = ceMinMarza.EditValue
+        redCijene("SKC_OPIS") = txtOpis.Text
+        redCijene("SKC_AKTIVNO") = ceAktivno.Checked
+        redCijene("SKC_HAPPYHOUR") = BooleanUBit(ceHappyHour.Checked)
+        redCijene("SKC_WEB_IDE") = ceDozvoljeniUlazi.Checked
+        redCijene("SKC_POS_APOTEKACIJENABEZ") = ceApotekaCijenaBez.EditValue
+        redCijene("SKC_POS_UDIOZAVODA") = ceudioZavoda.EditValue
+        redCijene("SKC_MINMARZA") = ceMinMarza.EditValue
         ' The expiry date is checked by its text, so a cleared editor is stored as DBNull.
         If deRok.Text = "" Then
-            sngNEWart("SKC_ROKDATUM") = DBNull.Value
+            redCijene("SKC_ROKDATUM") = DBNull.Value
         Else
-            sngNEWart("SKC_ROKDATUM") = deRok.EditValue
+            redCijene("SKC_ROKDATUM") = deRok.EditValue
         End If
         ' Only a successful save reselects the row, disposes clCjenovnik and unlocks the window.
         ' On failure the edit stays open.
-        If classCjenovnik.SnimiBezWriteXML(sngNEWart) Then
+        If classCjenovnik.SnimiBezWriteXML(redCijene) Then
             GView.SelectRow(myRowIndex)
             GView.FocusedRowHandle = myRowIndex
             ' The item's active status is refreshed only when the entry changed from inactive to

@@ -148,45 +148,45 @@ Partial Public Class CjenovnikForm
         Case Keys.F9
           ' The value is read before the filter is rewritten, because the focused row can change
           ' once the filter changes. An empty cell leaves sort and filter as they were.
-          Dim bq As String = Convert.ToString(GView.GetFocusedRowCellValue(colGRUPA))
-          If Not String.IsNullOrEmpty(bq) Then
+          Dim vrijednost As String = Convert.ToString(GView.GetFocusedRowCellValue(colGRUPA))
+          If Not String.IsNullOrEmpty(vrijednost) Then
             ' Each F9–F12 key sorts by catalog number, clears every column filter, then writes the
             ' focused value into the auto-filter row. Only the new single-column filter remains.
             ' BeginUpdate/EndUpdate make the grid refresh once rather than on each step.
             Me.GView.SortInfo.ClearAndAddRange(New DevExpress.XtraGrid.Columns.GridColumnSortInfo() {New DevExpress.XtraGrid.Columns.GridColumnSortInfo(colART_KATBR, DevExpress.Data.ColumnSortOrder.Ascending)})
             GView.BeginUpdate()
             GView.ClearColumnsFilter()
-            GView.SetRowCellValue(GridControl.AutoFilterRowHandle, colGRUPA, bq)
+            GView.SetRowCellValue(GridControl.AutoFilterRowHandle, colGRUPA, vrijednost)
             GView.EndUpdate()
           End If
 
         Case Keys.F10
-          Dim bq As String = Convert.ToString(GView.GetFocusedRowCellValue(colART_MARKA))
-          If Not String.IsNullOrEmpty(bq) Then
+          Dim vrijednost As String = Convert.ToString(GView.GetFocusedRowCellValue(colART_MARKA))
+          If Not String.IsNullOrEmpty(vrijednost) Then
             Me.GView.SortInfo.ClearAndAddRange(New DevExpress.XtraGrid.Columns.GridColumnSortInfo() {New DevExpress.XtraGrid.Columns.GridColumnSortInfo(colART_KATBR, DevExpress.Data.ColumnSortOrder.Ascending)})
             GView.BeginUpdate()
             GView.ClearColumnsFilter()
-            GView.SetRowCellValue(GridControl.AutoFilterRowHandle, colART_MARKA, bq)
+            GView.SetRowCellValue(GridControl.AutoFilterRowHandle, colART_MARKA, vrijednost)
             GView.EndUpdate()
           End If
 
         Case Keys.F11
-          Dim bq As String = Convert.ToString(GView.GetFocusedRowCellValue(colART_RANG))
-          If Not String.IsNullOrEmpty(bq) Then
+          Dim vrijednost As String = Convert.ToString(GView.GetFocusedRowCellValue(colART_RANG))
+          If Not String.IsNullOrEmpty(vrijednost) Then
             Me.GView.SortInfo.ClearAndAddRange(New DevExpress.XtraGrid.Columns.GridColumnSortInfo() {New DevExpress.XtraGrid.Columns.GridColumnSortInfo(colART_KATBR, DevExpress.Data.ColumnSortOrder.Ascending)})
             GView.BeginUpdate()
             GView.ClearColumnsFilter()
-            GView.SetRowCellValue(GridControl.AutoFilterRowHandle, colART_RANG, bq)
+            GView.SetRowCellValue(GridControl.AutoFilterRowHandle, colART_RANG, vrijednost)
             GView.EndUpdate()
           End If
 
         Case Keys.F12
-          Dim bq As String = Convert.ToString(GView.GetFocusedRowCellValue(colART_ZAMJENSKI))
-          If Not String.IsNullOrEmpty(bq) Then
+          Dim vrijednost As String = Convert.ToString(GView.GetFocusedRowCellValue(colART_ZAMJENSKI))
+          If Not String.IsNullOrEmpty(vrijednost) Then
             Me.GView.SortInfo.ClearAndAddRange(New DevExpress.XtraGrid.Columns.GridColumnSortInfo() {New DevExpress.XtraGrid.Columns.GridColumnSortInfo(colART_KATBR, DevExpress.Data.ColumnSortOrder.Ascending)})
             GView.BeginUpdate()
             GView.ClearColumnsFilter()
-            GView.SetRowCellValue(GridControl.AutoFilterRowHandle, colART_ZAMJENSKI, bq)
+            GView.SetRowCellValue(GridControl.AutoFilterRowHandle, colART_ZAMJENSKI, vrijednost)
             GView.EndUpdate()
           End If
       End Select
