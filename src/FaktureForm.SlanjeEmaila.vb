@@ -330,8 +330,8 @@ Partial Public Class FaktureForm
         ' Only gOnlineOffLine = 1 opens the check; any other value shows the not-available
         ' message.
         If gOnlineOffLine = 1 Then
-            Dim StanjeNormatived As New ProvjeraPomEvidencijeForm With {.MdiParent = Me.MdiParent, .myZagID = CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID))}
-            StanjeNormatived.Show()
+            Dim provjeraForm As New ProvjeraPomEvidencijeForm With {.MdiParent = Me.MdiParent, .myZagID = CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID))}
+            provjeraForm.Show()
         Else
             OpcijaNijeDostupnaUOffLine()
         End If
