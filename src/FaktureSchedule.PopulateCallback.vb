@@ -206,10 +206,10 @@ Partial Public Class FaktureSchedule
         xDTGodine.Rows.Clear()
         xDTGodine.Columns.Add("DD", GetType(String))
         xDTGodine.Columns.Add("Naziv", GetType(String))
-        Dim wRowzz As DataRow = xDTGodine.NewRow
-        wRowzz("DD") = "Dnevnik"
-        wRowzz("Naziv") = LR(2098)
-        xDTGodine.Rows.Add(wRowzz)
+        Dim red As DataRow = xDTGodine.NewRow
+        red("DD") = "Dnevnik"
+        red("Naziv") = LR(2098)
+        xDTGodine.Rows.Add(red)
         If gOnlineOffLine = 1 Then
             Dim clCboGodine As New classRMZag
             clCboGodine.ClientForm = Me

@@ -240,13 +240,13 @@ Partial Public Class FaktureSchedule
                 Case 0    'dnvno
                     RepeatType = 4
                     RepeatEach = DnevnoPonavljanje.RecurrenceInfo.Periodicity
-                    Dim DayContant As Integer = Fix(DnevnoPonavljanje.RecurrenceInfo.WeekDays)
+                    Dim odabraniDani As Integer = Fix(DnevnoPonavljanje.RecurrenceInfo.WeekDays)
                     sOpisIzvrsavanja = "Every " & RepeatEach & " day(s)"
                     ' 62 is the WeekDays value this form treats as "Every weekday". The run then
                     ' goes out as weekly on those days, every week, whatever periodicity was entered.
-                    If DayContant = 62 Then  'check per day per week
+                    If odabraniDani = 62 Then  'check per day per week
                         RepeatType = 8
-                        RepeatEach = DayContant
+                        RepeatEach = odabraniDani
                         sch_step = 1
                         sOpisIzvrsavanja = "Every weekday"
                     End If
