@@ -318,13 +318,13 @@ Partial Public Class classPOSKasa
     ''' <summary>
     ''' Runs on a thread other than the form's, so the result is handed over through CallClient.
     ''' </summary>
-    Private Sub MaksimalniDugPartneraCallBack(ByVal Rezulzt As IAsyncResult)
+    Private Sub MaksimalniDugPartneraCallBack(ByVal rezultat As IAsyncResult)
         Dim xClient As New CloudRMServisi3.CloudRMServisi3Client
-        xClient = DirectCast(Rezulzt.AsyncState, CloudRMServisi3.CloudRMServisi3Client)
+        xClient = DirectCast(rezultat.AsyncState, CloudRMServisi3.CloudRMServisi3Client)
         Dim err As String = String.Empty
         Dim preostalo As Decimal
         Try
-            preostalo = xClient.EndMaksimalniDugPartnera_Preostalo(Rezulzt)
+            preostalo = xClient.EndMaksimalniDugPartnera_Preostalo(rezultat)
             xClient.Close()
         Catch ex As Exception
             xClient.Abort()
@@ -383,13 +383,13 @@ Partial Public Class classPOSKasa
         End If
     End Sub
 
-    Private Sub RaspolozivostArtiklaCallBack(ByVal Rezulzt As IAsyncResult)
+    Private Sub RaspolozivostArtiklaCallBack(ByVal rezultat As IAsyncResult)
         Dim xClient As New CloudRMServisi3.CloudRMServisi3Client
-        xClient = DirectCast(Rezulzt.AsyncState, CloudRMServisi3.CloudRMServisi3Client)
+        xClient = DirectCast(rezultat.AsyncState, CloudRMServisi3.CloudRMServisi3Client)
         Dim err As String = String.Empty
         Dim raspolozivo As Decimal
         Try
-            raspolozivo = xClient.EndRaspolozivostArtiklaZaPOS(Rezulzt)
+            raspolozivo = xClient.EndRaspolozivostArtiklaZaPOS(rezultat)
             xClient.Close()
         Catch ex As Exception
             ' A failed read still answers the form (0, as RaspolozivostArtiklaSYNC gives), whose

@@ -298,18 +298,18 @@ Partial Public Class classPOSKasa
 
         Dim DTNarudzbe As New DataTable("Narudzbe")
         Dim drNar As DataRow
-        Dim lizaNar() As String = nizNaruzbi.Split(",")
+        Dim listaNarudzbi() As String = nizNaruzbi.Split(",")
         Dim i As Integer
 
         DTNarudzbe.Columns.Add("RMZ_ID", GetType(Int32))
         DTNarudzbe.Columns.Add("OTACID", GetType(Int32))
         DTNarudzbe.Columns.Add("PARTNER", GetType(String))
 
-        For i = 0 To lizaNar.GetLength(0) - 1
+        For i = 0 To listaNarudzbi.GetLength(0) - 1
             drNar = DTNarudzbe.NewRow
             ' RMZ_ID is an Int32 column, so a non-numeric entry throws here. Entries are not
             ' trimmed.
-            drNar("RMZ_ID") = lizaNar(i).ToString
+            drNar("RMZ_ID") = listaNarudzbi(i).ToString
             drNar("OTACID") = sveUOtacID
             drNar("PARTNER") = MoguciKupacKodZatvaranjaNarudzbi
             DTNarudzbe.Rows.Add(drNar)

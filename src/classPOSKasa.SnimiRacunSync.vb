@@ -44,8 +44,8 @@ Partial Public Class classPOSKasa
                 If String.IsNullOrWhiteSpace(KupacPrimalac.ObrJedPartner) Then 'ako nema aktivnog kupca  OBRADA
                     obrjedpartnera = CStr(classSklad.cacheSklad.Rows.Find(GetKasa.Skladiste)("SKH_OBRJED"))
                     If String.IsNullOrEmpty(obrjedpartnera) Then
-                        Dim Icesi As String = ""
-                        obrjedpartnera = classObrJed.GetObrJedPrvuNasilno(Icesi)
+                        Dim opisObrJed As String = ""
+                        obrjedpartnera = classObrJed.GetObrJedPrvuNasilno(opisObrJed)
                     End If
                 Else
                     obrjedpartnera = KupacPrimalac.ObrJedPartner
@@ -58,8 +58,8 @@ Partial Public Class classPOSKasa
                 If classObrJed.GetObrJed(ObrJed_Komercijalist) Is Nothing Then
                     obrjedpartnera = CStr(classSklad.cacheSklad.Rows.Find(GetKasa.Skladiste)("SKH_OBRJED"))
                     If String.IsNullOrEmpty(obrjedpartnera) Then
-                        Dim Icesi As String = ""
-                        obrjedpartnera = classObrJed.GetObrJedPrvuNasilno(Icesi)
+                        Dim opisObrJed As String = ""
+                        obrjedpartnera = classObrJed.GetObrJedPrvuNasilno(opisObrJed)
                     End If
                 Else
                     obrjedpartnera = ObrJed_Komercijalist
@@ -362,13 +362,13 @@ Partial Public Class classPOSKasa
                 ' compared.
                 If String.IsNullOrWhiteSpace(sMsgSqlLite) AndAlso Not String.IsNullOrWhiteSpace(LyonessCardID) AndAlso (VD = VrsteDokumenata.MaloprodajneFakture Or VD = VrsteDokumenata.ProizvodneFakture Or VD = VrsteDokumenata.VeleprodajneFakture) Then
                     'AM podaci o kartici i potroši bodova ncr
-                    Dim reklFakLOgic As Boolean = True
+                    Dim isStorno As Boolean = True
                     If oRMZag.P10_RMZ_PodVD = "Normalna faktura" Then
-                        reklFakLOgic = False
+                        isStorno = False
                     Else
-                        reklFakLOgic = True
+                        isStorno = True
                     End If
-                    oRMZag.SaveLyonessCard(conLok, tran, rmzID, LyonessCardID, reklFakLOgic)
+                    oRMZag.SaveLyonessCard(conLok, tran, rmzID, LyonessCardID, isStorno)
                 End If
 
                 If String.IsNullOrWhiteSpace(sMsgSqlLite) Then
