@@ -143,7 +143,7 @@ Partial Public Class CjenovnikForm
         ' This is a warning only. The copy form still opens afterwards with the possibly stale
         ' prices.
         If (SkladisteCijena <> 0) And gCIJENENISUOSVJEZENE Then
-            If (SkladisteCijena = CType(mojeSkladisteFiltera, Integer)) Then
+            If (SkladisteCijena = mojeSkladisteFiltera) Then
                 WarningMessage("Mijenjali ste cijene kroz 'Cjenovnike dobavljača' ovdje sada prvo pokrenite REFRESH opciju jer vam prikazani cjenovnik nije ažuriran i sve akcije kopiranja sa ovog skladišta mogu kopirati pogrešne cijene na ostala skladišta!")
             End If
         End If
