@@ -21,7 +21,6 @@ Partial Public Class FaktureForm
                    ByVal isDirect As Boolean,
                    ByVal SvegaUIzobilju As Boolean,
                    ByVal Slovo As String)
-        Dim rowHandle As Integer
         Dim RMID As Integer
         Dim Naslov As String
         Dim DefOperater As String
@@ -103,8 +102,7 @@ Partial Public Class FaktureForm
         End If
 
         ' RMID is the header ID that every report and print form below receives.
-        rowHandle = GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colRMZ_ID).ToString
-        RMID = CType(rowHandle, Integer)
+        RMID = GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colRMZ_ID).ToString
 
         ' In online mode, the line count returned by KontrolaPrinta must equal the rows in the
         ' bound DataTable. On a mismatch the grid is reloaded from the database and printing
