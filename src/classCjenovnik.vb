@@ -439,13 +439,11 @@ Partial Public Class classCjenovnik
     ''' </summary>
     Friend Shared Function VratiPupmadjijskeArtikle(ByVal ZaSkladiste As Short) As DataTable
 
-        Dim bos As Short = ZaSkladiste
-
         Dim tblPumpeArtikli As New DataTable("PumpeArt")
 
         ' Only pump articles of ZaSkladiste are returned. The Pumpa column must be non-null in
         ' every row, because CBool throws on DBNull, and And evaluates both sides.
-        Dim query = From skc In cacheSkladCijene Where skc("SKC_SIFRA") IsNot Nothing And CBool(skc("Pumpa")) = True Where skc("SKC_SKLADISTE") = bos Select SKC_SIFRA = skc("SKC_SIFRA"), SKC_CIJENASA = skc("SKC_CIJENASA")
+        Dim query = From skc In cacheSkladCijene Where skc("SKC_SIFRA") IsNot Nothing And CBool(skc("Pumpa")) = True Where skc("SKC_SKLADISTE") = ZaSkladiste Select SKC_SIFRA = skc("SKC_SIFRA"), SKC_CIJENASA = skc("SKC_CIJENASA")
         If query IsNot Nothing Then
             tblPumpeArtikli = modPomocneFunkcije.query_to_DataTable(query)
         End If
@@ -457,8 +455,6 @@ Partial Public Class classCjenovnik
     ''' The result has one row per price in the given warehouse whose article group is shown on POS.
     ''' </summary>
     Friend Shared Function PopulateArtikliPOS_LINQ(ByVal Skladiste As Integer) As DataTable
-
-        Dim xx As Integer = Skladiste
 
         Dim dtPosArtikalCache As New DataTable("POS")
         Dim qrySkladCijene = DataTableExtensions.AsEnumerable(cacheSkladCijene)
@@ -474,7 +470,7 @@ Partial Public Class classCjenovnik
                        Join art In qryArtikli On skc("SKC_SIFRA") Equals art("ART_SIFRA") _
                        Join grp In classArtikliKategorije.cacheGrupeArtikala On art("ART_GRUPA") Equals grp("AGP_ID") _
                        Where grp("AGP_POSTANI") = True _
-                       Where xx = skc("SKC_SKLADISTE") Select SKC_SIFRA = CStr(art("ART_SIFRA")), ART_KATBR = art("ART_KATBR"), ART_NAZIV = art("ART_NAZIV"), ART_JM = art("ART_JM"), SKC_CIJENASA = CDec(FormatNumber(skc("SKC_CIJENASA"), 2)), SKC_POS_APOTEKACIJENABEZ = CDec(skc("SKC_POS_APOTEKACIJENABEZ")), AGP_BOJA = NullToInt32(grp("AGP_BOJA")), PLU = CInt(art("ART_POS_PLUKASE"))
+                       Where Skladiste = skc("SKC_SKLADISTE") Select SKC_SIFRA = CStr(art("ART_SIFRA")), ART_KATBR = art("ART_KATBR"), ART_NAZIV = art("ART_NAZIV"), ART_JM = art("ART_JM"), SKC_CIJENASA = CDec(FormatNumber(skc("SKC_CIJENASA"), 2)), SKC_POS_APOTEKACIJENABEZ = CDec(skc("SKC_POS_APOTEKACIJENABEZ")), AGP_BOJA = NullToInt32(grp("AGP_BOJA")), PLU = CInt(art("ART_POS_PLUKASE"))
 
         If queryPOS IsNot Nothing Then
             dtPosArtikalCache = query_to_DataTable(queryPOS)
