@@ -58,8 +58,7 @@ Partial Public Class classPOSKasa
 
 
     Private Function DajMiNoviBrojPOSFaktureSQL(ByVal Skladiste As Int16, ByVal godinaDokumenta As Int16) As String
-        Dim NoviBroj As String = Nothing
-        Return NoviBroj
+        Return Nothing
     End Function
 
 
