@@ -70,7 +70,7 @@ Partial Public Class ArtikliForm
     End Sub
 
     Private Sub ArtikliForm_HelpButtonClicked(sender As Object, e As CancelEventArgs) Handles Me.HelpButtonClicked
-        HelpPoziv(1708)
+        HelpPoziv(PoglavljeHelpa.Sifrarnici_ArtikliIUsluge)
         ' Cancelling stops the form from switching to the question-mark help cursor, so one click
         ' on the help button opens help directly.
         e.Cancel = True

@@ -124,11 +124,11 @@ Partial Public Class CjenovnikForm
   Private Sub CjenovnikForm_HelpButtonClicked(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.HelpButtonClicked
     Select Case Me._VrstaSkladista
       Case 1
-        HelpPoziv(1205)
+        HelpPoziv(PoglavljeHelpa.Veleprodaja_Cjenovnik)
       Case 2
-        HelpPoziv(1306)
+        HelpPoziv(PoglavljeHelpa.Maloprodaja_Cjenovnik)
       Case 3
-        HelpPoziv(1405)
+        HelpPoziv(PoglavljeHelpa.Proizvodnja_Cjenovnik)
     End Select
     ' Cancelling always suppresses the standard help behaviour, even for a warehouse type other
     ' than 1–3, which opens no help topic.

@@ -44,7 +44,7 @@ Partial Public Class DrzaveKantoniOpcineForm
         End If
     End Sub
     Private Sub DrzaveKantoniOpcineForm_HelpButtonClicked(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.HelpButtonClicked
-        Call HelpPoziv(1706)
+        Call HelpPoziv(PoglavljeHelpa.Sifrarnici_OpcineDrzave)
         ' Cancelling stops the default WinForms help mode, where the cursor changes to a question
         ' mark.
         e.Cancel = True

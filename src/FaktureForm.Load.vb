@@ -42,17 +42,17 @@ Partial Public Class FaktureForm
 	Private Sub FaktureForm_HelpButtonClicked(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.HelpButtonClicked
 		Select Case Me.vrstaDokumenta
 			Case VrsteDokumenata.VeleprodajneFakture
-				HelpPoziv(1201)
+				HelpPoziv(PoglavljeHelpa.Veleprodaja_Fakture)
 			Case VrsteDokumenata.MaloprodajneFakture
-				HelpPoziv(1302)
+				HelpPoziv(PoglavljeHelpa.Maloprodaja_Fakture)
 			Case VrsteDokumenata.ProizvodneFakture
-				HelpPoziv(1401)
+				HelpPoziv(PoglavljeHelpa.Proizvodnja_Fakture)
 			Case VrsteDokumenata.VeleprodajniPredracuni
-				HelpPoziv(1202)
+				HelpPoziv(PoglavljeHelpa.Veleprodaja_Predracuni)
 			Case VrsteDokumenata.MaloprodajniPredracuni
-				HelpPoziv(1303)
+				HelpPoziv(PoglavljeHelpa.Maloprodaja_Predracuni)
 			Case VrsteDokumenata.ProizvodniPredracuni
-				HelpPoziv(1402)
+				HelpPoziv(PoglavljeHelpa.Proizvodnja_Predracuni)
 		End Select
 		' Cancelling stops the default help-button behaviour, the context-help cursor. It is
 		' cancelled for every document type, so a type without a case opens no help at all.
