@@ -206,7 +206,7 @@ Partial Public Class CjenovnikForm
 
     ' Warehouse type 2 puts the bold emphasis on the price with tax. Every other type emphasises
     ' the price without tax. UseFont decides whether the set font is actually applied.
-    If _VrstaSkladista = 2 Then
+    If _VrstaSkladista = VrsteSkladista.MaloprodajnoSkladiste Then
       lblCijenaSa.Appearance.Font = New Font("Tahoma", 8.25!, FontStyle.Bold)
       ceCijenaSa.Properties.Appearance.Font = New Font("Tahoma", 8.25!, FontStyle.Bold)
       ceCijenaSa.Properties.Appearance.Options.UseFont = True

@@ -76,7 +76,7 @@ Partial Public Class CjenovnikForm
 
             ' Store type 2 takes the gross price from Zaokruzi and works tax and net back from it;
             ' every other type builds gross from net.
-            If _VrstaSkladista = 2 Then
+            If _VrstaSkladista = VrsteSkladista.MaloprodajnoSkladiste Then
                 decCijenaSa = classServisiRM.Zaokruzi(decCijenaSa, 2, clCjenovnik.Sifra)
 
                 ' A rate of -100 would make the divisor zero, so tax is set to 0 instead.
