@@ -177,7 +177,7 @@ Partial Public Class classCjenovnik
         Else
             Me.MarzaPosizracunata = Me.MarzaIzracunata / Me.NC * 100
         End If
-        If VS = 2 Then
+        If VS = VrsteSkladista.MaloprodajnoSkladiste Then
             Me.PorezIzracunat = Me.CijenaSa - Me.CijenaBez
         Else
             Me.PorezIzracunat = Me.CijenaBez * Me.TAR_POSTO / 100
