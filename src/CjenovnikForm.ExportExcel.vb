@@ -176,7 +176,7 @@ Partial Public Class CjenovnikForm
                     PT.PreviewRibbonForm.BringToFront()
 
                 Catch ex As Exception
-                    MsgBox("Local error:" & ex.ToString.ToString)
+                    MsgBox("Local error:" & ex.ToString)
                 End Try
 
             Case 17 'rentevia export cijena
