@@ -1,4 +1,0 @@
-Partial Class GKDnevniForm
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class
