@@ -269,20 +269,20 @@ Partial Public Class MainForm
             BL_serviceGK.ClientCredentials.UserName.Password = gAutoLoginPassword
             BL_serviceGK.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudGK"))
 
-            Dim KokaIde As DataTable
-            KokaIde = New DataTable("tblGKMaster")
+            Dim gkMaster As DataTable
+            gkMaster = New DataTable("tblGKMaster")
             ' The copy lets the columns below be removed for the upload while the cached table
             ' keeps them.
-            KokaIde = classGKDnevni.cachoGKMaster.Copy()
-            If KokaIde.Columns.Contains("K_OPISKONTA") Then KokaIde.Columns.Remove("K_OPISKONTA")
-            If KokaIde.Columns.Contains("ObrJedNaziv") Then KokaIde.Columns.Remove("ObrJedNaziv")
-            If KokaIde.Columns.Contains("PARTNER") Then KokaIde.Columns.Remove("PARTNER")
-            If KokaIde.Columns.Contains("Protukonto") Then KokaIde.Columns.Remove("Protukonto")
-            If KokaIde.Columns.Contains("K_TIPKONTA") Then KokaIde.Columns.Remove("K_TIPKONTA")
-            If KokaIde.Columns.Contains("VEZNIDOK") Then KokaIde.Columns.Remove("VEZNIDOK")
+            gkMaster = classGKDnevni.cachoGKMaster.Copy()
+            If gkMaster.Columns.Contains("K_OPISKONTA") Then gkMaster.Columns.Remove("K_OPISKONTA")
+            If gkMaster.Columns.Contains("ObrJedNaziv") Then gkMaster.Columns.Remove("ObrJedNaziv")
+            If gkMaster.Columns.Contains("PARTNER") Then gkMaster.Columns.Remove("PARTNER")
+            If gkMaster.Columns.Contains("Protukonto") Then gkMaster.Columns.Remove("Protukonto")
+            If gkMaster.Columns.Contains("K_TIPKONTA") Then gkMaster.Columns.Remove("K_TIPKONTA")
+            If gkMaster.Columns.Contains("VEZNIDOK") Then gkMaster.Columns.Remove("VEZNIDOK")
 
             MojDataSet.Tables.Clear()
-            MojDataSet.Tables.Add(KokaIde)
+            MojDataSet.Tables.Add(gkMaster)
 
             Try
                 BL_serviceGK.RazmjenaGK(gFirmaGUID, MojDataSet, PovratnePoruke)
@@ -302,7 +302,7 @@ Partial Public Class MainForm
             ElseIf BezProblema Then
                 Cache_Delete("tblGKMaster", True)
             End If
-            If Not (KokaIde Is Nothing) Then KokaIde.Dispose()
+            If Not (gkMaster Is Nothing) Then gkMaster.Dispose()
         End If
 
         'SKL Razmjena
@@ -442,7 +442,7 @@ Partial Public Class MainForm
 
         'Delegat - kada pozivamo iz drugog threda
         'Ne dirati ove delegate
-        Dim Damelege As MainForm.DelegatUI
+        Dim delegatPrikaza As MainForm.DelegatUI
         Dim args() As Object
 
         ' The counter only grows on the UI thread. After 11 updates the 12th call resets it to 0
@@ -450,10 +450,10 @@ Partial Public Class MainForm
         If RibbonStatusBar1.InvokeRequired = True Then
             args = New Object() {mojeIme}
 
-            Damelege = New DelegatUI(AddressOf PrikazProgresaOsvjezavanja)
+            delegatPrikaza = New DelegatUI(AddressOf PrikazProgresaOsvjezavanja)
             ' Invoke is synchronous, so the worker thread waits until the caption is updated.
             ' _RefreshPosDelegat then also runs on the UI thread.
-            Me.RibbonStatusBar1.Invoke(Damelege, args)
+            Me.RibbonStatusBar1.Invoke(delegatPrikaza, args)
         Else
             If curProgress > 10 Then
                 curProgress = 0
