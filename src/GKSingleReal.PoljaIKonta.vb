@@ -365,11 +365,11 @@ Partial Public Class GKSingleReal
   End Sub
 
   Private Sub KontoCallback(ByVal konto As String, ByVal naziv As String, ByVal naziv2 As String, ByVal tipKonta As String)
-    Dim deShit As String = ""
+    Dim delegatKonta As String = ""
 
-    deShit = trenutniDelegatKonta
+    delegatKonta = trenutniDelegatKonta
 
-    Select Case deShit
+    Select Case delegatKonta
       Case "Konto"
         txtKonto.Text = konto
         lbnKonto.Text = naziv
