@@ -65,10 +65,10 @@ Partial Public Class FiskalizacijaForm
         cboStatus.Properties.Columns.Add(c)
     End Sub
     Private Sub txtPartner_LostFocus(sender As Object, e As EventArgs) Handles txtPartner.LostFocus
-        Dim botunEdit As TextEdit = CType(sender, TextEdit)
+        Dim partnerEdit As TextEdit = CType(sender, TextEdit)
         ' An empty code only clears the name label and keeps the address.
-        If botunEdit.Text <> "" Then
-            Dim clsPartner As New classPartneri(botunEdit.Text)
+        If partnerEdit.Text <> "" Then
+            Dim clsPartner As New classPartneri(partnerEdit.Text)
             If clsPartner.Naziv <> "" Then
                 lbnPartner.Text = clsPartner.Naziv
                 ' The address is filled only when empty, so a manual entry is not overwritten.
@@ -80,13 +80,13 @@ Partial Public Class FiskalizacijaForm
                 ' name. A pick arrives through PartnerCallback, and a cancel clears both code and
                 ' name.
                 Dim myPartnerForm As New PartneriForm(1)
-                If botunEdit.Text.startswith("-") Then
+                If partnerEdit.Text.startswith("-") Then
                     myPartnerForm.VrstaPoziva = VrstaPozivaEnum.Naziv
                 End If
                 myPartnerForm.SetPartnerCallBack = AddressOf PartnerCallback
-                myPartnerForm.PosiljalacVrijednost = botunEdit.Text
+                myPartnerForm.PosiljalacVrijednost = partnerEdit.Text
                 If myPartnerForm.ShowDialog(Me) <> DialogResult.OK Then
-                    botunEdit.Text = ""
+                    partnerEdit.Text = ""
                     lbnPartner.Text = ""
                 End If
                 myPartnerForm.Close()

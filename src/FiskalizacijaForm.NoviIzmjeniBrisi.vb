@@ -42,7 +42,7 @@ Partial Public Class FiskalizacijaForm
         UG = UG.Substring(1)
 
         NP = GView.GetFocusedRowCellValue(colP_NAZIV)
-        NP = ReplaceLudo(NP)
+        NP = OcistiNazivZaDatoteke(NP)
 
 
         Dim PART As String = GView.GetFocusedRowCellValue(colPARTNER)
@@ -199,7 +199,7 @@ Partial Public Class FiskalizacijaForm
     ''' strips quotes, apostrophes, '&amp;', slashes and '*'. Because stripping happens after the
     ''' cut, the result can be under 50. For example " A/B &amp; Co " gives "AB  Co".
     ''' </summary>
-    Private Function ReplaceLudo(Ime As String) As String
+    Private Function OcistiNazivZaDatoteke(Ime As String) As String
         Dim R As String = NullToPrazno(Ime).Trim
         If R.Length > 50 Then R = R.Substring(0, 50)
         R = R.Replace("""", "")

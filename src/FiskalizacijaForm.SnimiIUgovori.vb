@@ -92,7 +92,7 @@ Partial Public Class FiskalizacijaForm
         myUgovor = myUgovor.Substring(1)
 
         Dim myPNAZIV As String = GView.GetFocusedRowCellValue(colP_NAZIV)
-        myPNAZIV = ReplaceLudo(myPNAZIV)
+        myPNAZIV = OcistiNazivZaDatoteke(myPNAZIV)
 
         Dim myPartner As String = GView.GetFocusedRowCellValue(colPARTNER)
         Dim myIBFU As String = GView.GetFocusedRowCellValue(colIBFU)
