@@ -443,8 +443,8 @@ Partial Public Class GKDnevniForm
     Friend Sub SnimiStavkuThreadStart(ByVal isNew As Boolean, ByVal drow As DataRow)
 
         If gOnlineOffLine = 1 Then
-            Dim mutObjekat As New classSnimiGKDnevni(fGKDnevni, isNew, Drow_DS(drow, False))
-            SnimiGKDnevniThread = New Thread(AddressOf mutObjekat.SnimiStavku)
+            Dim snimiStavkuObjekat As New classSnimiGKDnevni(fGKDnevni, isNew, Drow_DS(drow, False))
+            SnimiGKDnevniThread = New Thread(AddressOf snimiStavkuObjekat.SnimiStavku)
             SnimiGKDnevniThread.Name = "SnimiGKDnevni"
             ' As a background thread, it does not keep the process alive after the form closes.
             SnimiGKDnevniThread.IsBackground = True
