@@ -198,15 +198,15 @@ Partial Public Class InventuraForm
     End Sub
 
     Private Sub MobilniCitaciCallBack(ByVal Model As Short, ByVal DTStavke As DataTable, ByVal noviDok As Boolean)
-        Dim csmes As String = ""
+        Dim odgovorServisa As String = ""
 
         ' The scanner import runs against the focused header, and its response is shown only when
         ' there is one. The item grid is always reloaded afterwards so imported items appear.
         SetHourGlass(True)
-        csmes = classServisiRM.MobilniCitaci_Inventura(CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID)), CDate(GVZag.GetFocusedRowCellValue(colRMZ_DATDOK)), _Konto, _vrstaSkladista, DTStavke, noviDok)
+        odgovorServisa = classServisiRM.MobilniCitaci_Inventura(CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID)), CDate(GVZag.GetFocusedRowCellValue(colRMZ_DATDOK)), _Konto, _vrstaSkladista, DTStavke, noviDok)
 
-        If Not String.IsNullOrEmpty(csmes) Then
-            MyNotePad(ParsirajCloudOdgovor(csmes))
+        If Not String.IsNullOrEmpty(odgovorServisa) Then
+            MyNotePad(ParsirajCloudOdgovor(odgovorServisa))
         End If
 
         PopulateGridStavke(CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID)), _vrstaSkladista)
@@ -258,34 +258,34 @@ Partial Public Class InventuraForm
             End If
             Return False
         End If
-        Dim csw As String = ""
-        Dim cnb As Windows.Forms.Control = Nothing
+        Dim porukaGreske As String = ""
+        Dim kontrolaZaFokus As Windows.Forms.Control = Nothing
         If txtBroj.Text = "" Then
-            csw = LR(176, -1) & vbNewLine
-            csw = csw + " - " + lblBroj.Text + vbNewLine
-            cnb = txtBroj
+            porukaGreske = LR(176, -1) & vbNewLine
+            porukaGreske = porukaGreske + " - " + lblBroj.Text + vbNewLine
+            kontrolaZaFokus = txtBroj
         End If
         If deDatum.Text = "" Then
-            If csw = "" Then
-                csw = LR(176, -1) & vbNewLine
-                cnb = deDatum
+            If porukaGreske = "" Then
+                porukaGreske = LR(176, -1) & vbNewLine
+                kontrolaZaFokus = deDatum
             End If
-            csw = csw + " - " + lblDatum.Text + vbNewLine
+            porukaGreske = porukaGreske + " - " + lblDatum.Text + vbNewLine
         End If
         ' A unit code that was typed but resolves to no name counts as invalid. This replaces any
         ' message built so far.
         If String.IsNullOrWhiteSpace(lbnObrJed.Text) And Not String.IsNullOrWhiteSpace(txtObrJed.Text) Then
-            csw = LR(177, -1) & vbNewLine ' neispravan podatak
-            csw = csw + " - " + lblObrJed.Text + vbNewLine
-            If cnb Is Nothing Then cnb = txtObrJed
+            porukaGreske = LR(177, -1) & vbNewLine ' neispravan podatak
+            porukaGreske = porukaGreske + " - " + lblObrJed.Text + vbNewLine
+            If kontrolaZaFokus Is Nothing Then kontrolaZaFokus = txtObrJed
         End If
         If _Konto < 1 Then
-            csw = LR(3174, -1)
+            porukaGreske = LR(3174, -1)
         End If
 
-        If Not csw = "" Then
-            WarningMessage(csw & vbNewLine & LR(352, -1))
-            If cnb IsNot Nothing Then cnb.Focus()
+        If Not porukaGreske = "" Then
+            WarningMessage(porukaGreske & vbNewLine & LR(352, -1))
+            If kontrolaZaFokus IsNot Nothing Then kontrolaZaFokus.Focus()
             Return False
         End If
         ' The document number must not repeat for this _Konto, year of the date and document type.
@@ -309,7 +309,7 @@ Partial Public Class InventuraForm
         End If
 
         Cursor.Current = Cursors.WaitCursor
-        csw = ""
+        porukaGreske = ""
 
         With clZag
             .P01_RMZ_ID = zagId
@@ -341,11 +341,11 @@ Partial Public Class InventuraForm
         ' Online mode saves through a background thread. Otherwise the row goes into the local
         ' cache, and the cache is written out with XML_Sync.
         If gOnlineOffLine = 1 Then
-            Dim cinz As New classRMSnimiZagAsync(Me, isNew, clZag, Name.ToLower, "", "")
-            cinz.iTip = 0
-            cinz.pomocniDT = Nothing
-            cinz.oldID = zagId
-            SnimiZagThread = New Threading.Thread(AddressOf cinz.SnimiZag)
+            Dim snimanjeZag As New classRMSnimiZagAsync(Me, isNew, clZag, Name.ToLower, "", "")
+            snimanjeZag.iTip = 0
+            snimanjeZag.pomocniDT = Nothing
+            snimanjeZag.oldID = zagId
+            SnimiZagThread = New Threading.Thread(AddressOf snimanjeZag.SnimiZag)
             SnimiZagThread.Name = "SnimiRMZag"
             SnimiZagThread.IsBackground = True
             SnimiZagThread.Start()
@@ -419,24 +419,24 @@ Partial Public Class InventuraForm
         End If
 
         Dim runMeNext As Boolean = True
-        Dim csw As String = ""
-        Dim cnb As Windows.Forms.Control = Nothing
+        Dim porukaGreske As String = ""
+        Dim kontrolaZaFokus As Windows.Forms.Control = Nothing
         If txtSifra.Text = "" Then
-            csw = LR(176, -1) & vbNewLine
-            csw += " - " + lblSifra.Text + vbNewLine
-            cnb = txtSifra
+            porukaGreske = LR(176, -1) & vbNewLine
+            porukaGreske += " - " + lblSifra.Text + vbNewLine
+            kontrolaZaFokus = txtSifra
         End If
         ' A code the price list cannot name is rejected, and the shown name is cleared. The
         ' message is appended to any earlier one.
         If String.IsNullOrWhiteSpace(classCjenovnik.GetArtikalNameShort(txtSifra.Text, _Konto, True)) Then
             lbnSifra.Text = String.Empty
-            csw += LR(177, -1) & vbNewLine & " - " & lblSifra.Text & vbNewLine
-            cnb = txtSifra
+            porukaGreske += LR(177, -1) & vbNewLine & " - " & lblSifra.Text & vbNewLine
+            kontrolaZaFokus = txtSifra
         End If
 
-        If Not csw = "" Then
-            WarningMessage(csw & vbNewLine & LR(352, -1))
-            cnb.Focus()
+        If Not porukaGreske = "" Then
+            WarningMessage(porukaGreske & vbNewLine & LR(352, -1))
+            kontrolaZaFokus.Focus()
             Return False
         End If
 
@@ -543,11 +543,11 @@ Partial Public Class InventuraForm
 
 
         If gOnlineOffLine = 1 Then
-            Dim cinz As New classRMSnimiStaAsync(Me, isNew, String.Empty, clSta, Name)
-            cinz.iTip = 0
-            cinz.pomocniDS = Nothing
-            cinz.oldID = staId
-            SnimiStaThread = New Threading.Thread(AddressOf cinz.SnimiSta)
+            Dim snimanjeSta As New classRMSnimiStaAsync(Me, isNew, String.Empty, clSta, Name)
+            snimanjeSta.iTip = 0
+            snimanjeSta.pomocniDS = Nothing
+            snimanjeSta.oldID = staId
+            SnimiStaThread = New Threading.Thread(AddressOf snimanjeSta.SnimiSta)
             SnimiStaThread.Name = "SnimiRMSta"
             SnimiStaThread.IsBackground = True
             SnimiStaThread.Start()

@@ -64,11 +64,11 @@ Partial Public Class InventuraForm
             Mjesec = 0
         ElseIf Not IsNumeric(cboGodina.EditValue) Then
             vrGodMjes = 1
-            ' An empty EditValue fails on ToString, a value without a hyphen fails on Doo(1), and
+            ' An empty EditValue fails on ToString, a value without a hyphen fails on godinaMjesec(1), and
             ' parts above 32767 overflow Short.
-            Dim Doo = cboGodina.EditValue.ToString.Split("-")
-            Godina = Doo(0).ToString
-            Mjesec = Doo(1).ToString
+            Dim godinaMjesec = cboGodina.EditValue.ToString.Split("-")
+            Godina = godinaMjesec(0).ToString
+            Mjesec = godinaMjesec(1).ToString
         Else
             vrGodMjes = 2
             Godina = 0
@@ -133,9 +133,9 @@ Partial Public Class InventuraForm
             Mjesec = 0
         ElseIf Not IsNumeric(cboGodina.EditValue) Then
             vrGodMjes = 1
-            Dim Doo = cboGodina.EditValue.ToString.Split("-")
-            Godina = Doo(0).ToString
-            Mjesec = Doo(1).ToString
+            Dim godinaMjesec = cboGodina.EditValue.ToString.Split("-")
+            Godina = godinaMjesec(0).ToString
+            Mjesec = godinaMjesec(1).ToString
         Else
             vrGodMjes = 2
             Godina = 0
