@@ -342,12 +342,12 @@ Partial Public Class GKKUFKIFForm
 
 
     Private Sub PopulateGodine()
-        Dim BoniGroupsList() As String
+        Dim godineKufKif() As String
 
         cboGodine.Properties.Items.Clear()
-        BoniGroupsList = classGKDnevni.PopulateCboGodineKufKif
-        If BoniGroupsList.Length > 0 Then
-            For Each s As String In BoniGroupsList
+        godineKufKif = classGKDnevni.PopulateCboGodineKufKif
+        If godineKufKif.Length > 0 Then
+            For Each s As String In godineKufKif
                 cboGodine.Properties.Items.Add(s)
             Next
             ' The first year in the list becomes the selection. An empty list leaves cboGodine
