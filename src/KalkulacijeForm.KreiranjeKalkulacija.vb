@@ -253,10 +253,10 @@ Partial Public Class KalkulacijeForm
                 Dim InfoPrikaz As String = BooleanUBit(GetUser.PrikazMasaZapreminaInfo)
                 Dim serijskiB As String = BooleanUBit(GetUser.PrikazSerBrojevi)
 
-                Dim stingBooleToUpplay As String = BooleanUBit(GetUser.PrikazPorezInfo)
+                Dim prikazPorezInfoBit As String = BooleanUBit(GetUser.PrikazPorezInfo)
 
                 ' This report ignores the grid sort and always orders items by RMS_ID ascending.
-                Dim Izvjestaj As New RMFaktura(Nothing, False, "PovratDobavljacu", LR(1929, -1), CInt(Me.GVZag.GetFocusedRowCellValue(Me.colRMZ_ID)), CStr(Me.GVZag.GetFocusedRowCellValue(Me.colRMZ_DOK)), stampanjeDodatnogOpisa, pStampaBarkodova, "0", "0", InfoPrikaz, stampanjeDodatnogOpisaUStavke, serijskiB, "dbo.tblRMSta.RMS_ID ASC", "0", "0", 2, "0", stingBooleToUpplay, "0", 0, "0", True, False)
+                Dim Izvjestaj As New RMFaktura(Nothing, False, "PovratDobavljacu", LR(1929, -1), CInt(Me.GVZag.GetFocusedRowCellValue(Me.colRMZ_ID)), CStr(Me.GVZag.GetFocusedRowCellValue(Me.colRMZ_DOK)), stampanjeDodatnogOpisa, pStampaBarkodova, "0", "0", InfoPrikaz, stampanjeDodatnogOpisaUStavke, serijskiB, "dbo.tblRMSta.RMS_ID ASC", "0", "0", 2, "0", prikazPorezInfoBit, "0", 0, "0", True, False)
 
                 Dim printTool As New DevExpress.XtraReports.UI.ReportPrintTool(Izvjestaj)
                 printTool.ShowRibbonPreview()
