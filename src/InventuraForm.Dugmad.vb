@@ -248,7 +248,6 @@ Partial Public Class InventuraForm
     End Sub
 
     Private Function SnimiZaglavlje() As Boolean
-        Dim vratiFunkciju As Boolean
         Dim runMeNext As Boolean = True
         If trenutnoPravo < 2 Then 'provjera prava
             If isNew Then
@@ -375,8 +374,7 @@ Partial Public Class InventuraForm
         End If
         clZag.Dispose()
 
-        vratiFunkciju = runMeNext
-        Return vratiFunkciju
+        Return runMeNext
     End Function
 
     ''' <summary>
@@ -408,7 +406,6 @@ Partial Public Class InventuraForm
     End Sub
 
     Private Function SnimiStavku() As Boolean
-        Dim vratiFunkciju As Boolean
         If trenutnoPravo < 2 Then 'provjera prava
             If isNew Then
                 WarningMessage(LR(2180, -1))
@@ -559,9 +556,7 @@ Partial Public Class InventuraForm
             End If
             XML_Sync("RM")
         End If
-        vratiFunkciju = runMeNext
-
-        Return vratiFunkciju
+        Return runMeNext
     End Function
 
     Friend Sub SnimiStaEnd(OldID As Integer, newID As Integer, sMessage As String)
