@@ -249,7 +249,7 @@ Partial Public Class InventuraForm
 
     Private Function SnimiZaglavlje() As Boolean
         Dim runMeNext As Boolean = True
-        If trenutnoPravo < 2 Then 'provjera prava
+        If trenutnoPravo < PravaKorisnika.Dodavanje Then 'provjera prava
             If isNew Then
                 WarningMessage(LR(2179, -1))
             Else
@@ -406,7 +406,7 @@ Partial Public Class InventuraForm
     End Sub
 
     Private Function SnimiStavku() As Boolean
-        If trenutnoPravo < 2 Then 'provjera prava
+        If trenutnoPravo < PravaKorisnika.Dodavanje Then 'provjera prava
             If isNew Then
                 WarningMessage(LR(2180, -1))
             Else

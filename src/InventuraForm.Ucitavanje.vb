@@ -482,7 +482,7 @@ Partial Public Class InventuraForm
             Call PopulateGridZagPrekoKlaseAsync()
         Else
             _Konto = -1
-            trenutnoPravo = 0
+            trenutnoPravo = PravaKorisnika.BezPrava
         End If
 
     End Sub

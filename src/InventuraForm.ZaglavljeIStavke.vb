@@ -113,7 +113,7 @@ Partial Public Class InventuraForm
         If Not btnNovoZaglavlje.Enabled Then Return
 
         ' Adding a header needs right 2 or higher.
-        If trenutnoPravo < 2 Then
+        If trenutnoPravo < PravaKorisnika.Dodavanje Then
             WarningMessage(LR(2179, -1))
             Exit Sub
         End If
@@ -165,7 +165,7 @@ Partial Public Class InventuraForm
 
         ' Only rights 3 and 5 may edit. Right 2 can add but not edit, and right 4 can delete but
         ' not edit.
-        If trenutnoPravo = 3 Or trenutnoPravo = 5 Then
+        If trenutnoPravo = PravaKorisnika.Novi_Izmjena Or trenutnoPravo = PravaKorisnika.Novi_Izmjena_Brisanje Then
         Else
             WarningMessage(LR(2169, -1))
             Exit Sub
@@ -197,7 +197,7 @@ Partial Public Class InventuraForm
     Private Sub NovaStavka(pritisnutoJeDugme As Boolean)
         If pritisnutoJeDugme AndAlso Not btnNovaStavka.Enabled Then Return
 
-        If trenutnoPravo < 2 Then
+        If trenutnoPravo < PravaKorisnika.Dodavanje Then
             WarningMessage(LR(2180, -1))
             Exit Sub
         End If
@@ -236,7 +236,7 @@ Partial Public Class InventuraForm
     Private Sub IzmjeniStavku(pritisnutoJeDugme As Boolean)
         If pritisnutoJeDugme AndAlso Not btnIzmjeniStavku.Enabled Then Return
 
-        If trenutnoPravo = 3 Or trenutnoPravo = 5 Then
+        If trenutnoPravo = PravaKorisnika.Novi_Izmjena Or trenutnoPravo = PravaKorisnika.Novi_Izmjena_Brisanje Then
         Else
             WarningMessage(LR(2180, -1))
             Exit Sub
@@ -278,7 +278,7 @@ Partial Public Class InventuraForm
         ' online state (gOnlineOffLine not 0).
         If myPRIKAZ = 1 Then Exit Sub
 
-        If trenutnoPravo < 4 Then
+        If trenutnoPravo < PravaKorisnika.Brisanje Then
             WarningMessage(LR(2181, -1))
             Exit Sub
         End If
@@ -357,7 +357,7 @@ Partial Public Class InventuraForm
     Private Sub BrisiStavku()
         If myPRIKAZ = 1 Then Exit Sub
 
-        If trenutnoPravo < 4 Then
+        If trenutnoPravo < PravaKorisnika.Brisanje Then
             WarningMessage(LR(2181, -1))
             Exit Sub
         End If

@@ -26,7 +26,7 @@ Partial Public Class KalkulacijeForm
         If myPRIKAZ = 1 Then Exit Sub
 
         ' Rights below 4 get a warning instead of deletion.
-        If Me.trenutnoPravo < 4 Then
+        If Me.trenutnoPravo < PravaKorisnika.Brisanje Then
             modPomocneFunkcije.WarningMessage(modPomocneFunkcije.LR((2181)))
             Exit Sub
         End If
@@ -119,7 +119,7 @@ Partial Public Class KalkulacijeForm
 
         If myPRIKAZ = 1 Then Exit Sub
 
-        If Me.trenutnoPravo < 4 Then
+        If Me.trenutnoPravo < PravaKorisnika.Brisanje Then
             modPomocneFunkcije.WarningMessage(modPomocneFunkcije.LR((2181)))
             Exit Sub
         End If

@@ -255,7 +255,7 @@ Partial Public Class KalkulacijeForm
             PopulateSvega()
         Else
             _Konto = -1
-            trenutnoPravo = 0
+            trenutnoPravo = PravaKorisnika.BezPrava
         End If
 
 

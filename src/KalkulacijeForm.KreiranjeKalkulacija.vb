@@ -273,7 +273,7 @@ Partial Public Class KalkulacijeForm
     Private Sub RasporedZavisnihTroskovaF()
         If gOnlineOffLine <> 1 Then OpcijaNijeDostupnaUOffLine() : Exit Sub
 
-        If trenutnoPravo <> 3 And trenutnoPravo <> 5 Then WarningMessage(LR(2169, -1)) : Exit Sub
+        If trenutnoPravo <> PravaKorisnika.Novi_Izmjena And trenutnoPravo <> PravaKorisnika.Novi_Izmjena_Brisanje Then WarningMessage(LR(2169, -1)) : Exit Sub
 
         If Me.GVZag.FocusedRowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then Exit Sub
         If Me.GVZag.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle Then Exit Sub
@@ -323,7 +323,7 @@ Partial Public Class KalkulacijeForm
         ' Rights are read for the chosen warehouse before checking them. Values below 2 are
         ' refused.
         PostaviPravo(Sklad)
-        If Me.trenutnoPravo < 2 Then
+        If Me.trenutnoPravo < PravaKorisnika.Dodavanje Then
             WarningMessage(LR(2179, -1))
             Exit Sub
         End If

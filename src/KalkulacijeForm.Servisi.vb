@@ -357,7 +357,7 @@ Partial Public Class KalkulacijeForm
 
 		PostaviPravo(localKonto)
 		' The rights set by PostaviPravo for that warehouse must be at least 2.
-		If trenutnoPravo < 2 Then
+		If trenutnoPravo < PravaKorisnika.Dodavanje Then
 			WarningMessage(LR(2179, -1))
 			Exit Sub
 		End If

@@ -12,7 +12,7 @@ Partial Public Class KalkulacijeForm
     Private Function SnimiStavku() As Boolean
         ' Users with a right level below 2 cannot save. New and existing lines get the same
         ' warning.
-        If trenutnoPravo < 2 Then
+        If trenutnoPravo < PravaKorisnika.Dodavanje Then
             If isNew Then
                 WarningMessage(LR(2180))
             Else

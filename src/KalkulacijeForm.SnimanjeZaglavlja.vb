@@ -21,7 +21,7 @@ Partial Public Class KalkulacijeForm
         Dim lResult As Boolean
         ' Rights below 2 cannot save. The warning depends on whether the header is new or
         ' existing.
-        If trenutnoPravo < 2 Then
+        If trenutnoPravo < PravaKorisnika.Dodavanje Then
             If isNew Then
                 WarningMessage(LR(2179))
             Else
