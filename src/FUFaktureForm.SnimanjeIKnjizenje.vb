@@ -266,7 +266,7 @@ Partial Public Class FUFaktureForm
         Me.deDPO.EditValue = Nothing
         ' The currency resets to the firm's domestic currency, not to empty.
         Me.LookUpValuta.EditValue = GetFirma.DomVal
-        Me.ComboVrstaFakture.SelectedIndex = 0
+        Me.ComboVrstaFakture.SelectedIndex = VrsteFaktureIndex.NormalnaFaktura
         Me.txtBF.Text = String.Empty
         Me.txtBFStornoDokumenta.Text = String.Empty
         Me.txtNapomena.Text = String.Empty

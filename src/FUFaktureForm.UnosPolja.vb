@@ -458,7 +458,7 @@ Partial Public Class FUFaktureForm
     Private Sub StornoDokCallBack(ByVal str1 As String, ByVal str2 As String, ByVal str3 As String, str4 As String)
         If Not String.IsNullOrWhiteSpace(str1) Then
             txtBFStornoDokumenta.Text = str1
-            ComboVrstaFakture.SelectedIndex = 2
+            ComboVrstaFakture.SelectedIndex = VrsteFaktureIndex.ReklamiranaFaktura
         End If
     End Sub
 
