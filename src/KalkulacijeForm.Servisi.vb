@@ -28,10 +28,10 @@ Partial Public Class KalkulacijeForm
 					myFormSerDoDatum.Show()
 				End If
 				Exit Sub
-			Case 1
+			Case modConstants.Servisi.KopiranjeDok
 				KreirajKopijuDokumenta()
 				Exit Sub
-			Case 2
+			Case modConstants.Servisi.SerialeDok
 				' otvara formu za evidentiranje serijskih brojeva u odnosu na pojedini zapis na stavkama
 				If gOnlineOffLine = 1 Then
 					modPomocneFunkcije.SetHourGlass(True)
@@ -42,7 +42,7 @@ Partial Public Class KalkulacijeForm
 					myFormSerDoDatum.Show()
 				End If
 				Exit Sub
-			Case 6
+			Case modConstants.Servisi.Serijski
 				' otvara formu za evidentiranje serijskih brojeva u odnosu na pojedini zapis na stavkama
 				If gOnlineOffLine = 1 Then
 					modPomocneFunkcije.SetHourGlass(True)
@@ -72,7 +72,7 @@ Partial Public Class KalkulacijeForm
 				'EXPORT nove dekoklaracije ZA KONTROLOR PODATAKA !!!
 				classServisiRM.Servis_ExportDeklaracija(GVZag.GetFocusedRowCellValue(colRMZ_ID), True, vrstaDokumenta, GVZag.GetFocusedRowCellValue(colRMZ_TKM))
 				Exit Sub
-			Case 10
+			Case modConstants.Servisi.SpajanjeKalkulacija
 				'SPAJANJE KALKULACIJA
 				modPomocneFunkcije.ShowYesNo(LR(2842, -1) & "...", LR(2154, -1), "lorneTra EDI", False)
 				' gYesNo is 0 when the user declines, and then nothing is merged.
@@ -86,7 +86,7 @@ Partial Public Class KalkulacijeForm
 				Me.PopulateGridZaglavlja()
 
 				Exit Sub
-			Case 11
+			Case modConstants.Servisi.GenerisanjeNaimenovanja
 				'GENERIRANJE Naimenovanja Kalkulacija na temelju zaglavlja prometa
 
 				If gOnlineOffLine <> 1 Then
@@ -127,7 +127,7 @@ Partial Public Class KalkulacijeForm
 					modPomocneFunkcije.OpcijaNijeDostupnaUOffLine()
 				End If
 				Exit Sub
-			Case 13
+			Case modConstants.Servisi.GenerisanjeSkarta
 				'GENERIRANJE ŠKARTA
 				If gOnlineOffLine <> 1 Then
 					modPomocneFunkcije.OpcijaNijeDostupnaUOffLine()
