@@ -9,7 +9,7 @@ Partial Public Class KalkulacijeForm
         Friend Enum EnumVPTipPodDo2 As Short
             ''' <summary>
             ''' The import calculation (rgVrstaUnosa "uvoZ", value 2): only it saves its lines'
-            ''' serial numbers (KalkulacijeForm.10.vb, PodVD = 2), and those go to the lines as UCD.
+            ''' serial numbers (KalkulacijeForm.SnimanjeStavke.vb, PodVD = 2), and those go to the lines as UCD.
             ''' </summary>
             Pri_KOM = 2
         End Enum
