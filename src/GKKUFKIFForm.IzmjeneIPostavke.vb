@@ -136,7 +136,7 @@ Partial Public Class GKKUFKIFForm
         Dim strTD As String = ""
 
         Dim kk As Integer
-        Dim Idd As String
+        Dim idReda As String
 
         ' InputBox returns an empty string on Cancel, so Cancel aborts here.
         strTD = InputBox("Upišite novi TD:", "TIP DOKUMENTA")
@@ -148,42 +148,42 @@ Partial Public Class GKKUFKIFForm
         ' Selected IDs are sent as one comma-separated string, e.g. "12,15,20". With no selection
         ' the string stays empty and the service is not called.
         For kk = 0 To arr.Length - 1
-            Idd = GView.GetRowCellValue(arr(kk), "ID")
+            idReda = GView.GetRowCellValue(arr(kk), "ID")
             If mIDs = "" Then
-                mIDs = Idd
+                mIDs = idReda
             Else
-                mIDs = mIDs & "," & Idd
+                mIDs = mIDs & "," & idReda
             End If
         Next
 
         If NullToPrazno(mIDs) = "" Then Exit Sub
 
-        Dim tt As New CloudGK.CloudGKClient
+        Dim gkKlijent As New CloudGK.CloudGKClient
 
-        tt.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
-        tt.ClientCredentials.UserName.Password = gAutoLoginPassword
+        gkKlijent.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        gkKlijent.ClientCredentials.UserName.Password = gAutoLoginPassword
         ' Each call sets the endpoint address from Get_BL_Service_URI, replacing the configured
         ' one.
-        tt.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudGK"))
+        gkKlijent.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudGK"))
 
-        Dim vv As String = String.Empty
+        Dim odgovorServisa As String = String.Empty
 
         Try
-            vv = tt.GKKUFKIFPromjenaTD(gFirmaGUID, mIDs, strTD)
-            tt.Close()
+            odgovorServisa = gkKlijent.GKKUFKIFPromjenaTD(gFirmaGUID, mIDs, strTD)
+            gkKlijent.Close()
 
             ' A non-empty string from the service is a message for the user. An empty string means
             ' there is nothing to report.
-            If vv <> "" Then
-                MsgBox(vv)
+            If odgovorServisa <> "" Then
+                MsgBox(odgovorServisa)
             End If
 
         Catch ex As Net.WebException
             GlobalServiceMessage("classGKServisi-PopulateGridKufKif", ex.ToString)
         Catch ex As Exception
-            WarningMessage(vv & ex.ToString)
+            WarningMessage(odgovorServisa & ex.ToString)
         Finally
-            If tt.State <> System.ServiceModel.CommunicationState.Closed Then tt.Abort()
+            If gkKlijent.State <> System.ServiceModel.CommunicationState.Closed Then gkKlijent.Abort()
         End Try
 
         ' The grid is reloaded even when the call threw, so it shows whatever the server holds.
@@ -194,20 +194,20 @@ Partial Public Class GKKUFKIFForm
     Private Sub Refresh_TD()
 
         Cursor.Current = Cursors.WaitCursor
-        Dim tt As New CloudGK.CloudGKClient
+        Dim gkKlijent As New CloudGK.CloudGKClient
 
-        tt.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
-        tt.ClientCredentials.UserName.Password = gAutoLoginPassword
-        tt.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudGK"))
+        gkKlijent.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        gkKlijent.ClientCredentials.UserName.Password = gAutoLoginPassword
+        gkKlijent.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudGK"))
 
-        Dim vv As String = String.Empty
+        Dim odgovorServisa As String = String.Empty
 
         Try
-            vv = tt.GKKUFKIFRefreshTD(gFirmaGUID)
-            tt.Close()
-            If vv <> "" Then
+            odgovorServisa = gkKlijent.GKKUFKIFRefreshTD(gFirmaGUID)
+            gkKlijent.Close()
+            If odgovorServisa <> "" Then
                 Cursor.Current = Cursors.Default
-                MsgBox(vv)
+                MsgBox(odgovorServisa)
             End If
             Cursor.Current = Cursors.Default
         Catch ex As Net.WebException
@@ -216,10 +216,10 @@ Partial Public Class GKKUFKIFForm
             Exit Sub
         Catch ex As Exception
             Cursor.Current = Cursors.Default
-            WarningMessage(vv & ex.ToString)
+            WarningMessage(odgovorServisa & ex.ToString)
             Exit Sub
         Finally
-            If tt.State <> System.ServiceModel.CommunicationState.Closed Then tt.Abort()
+            If gkKlijent.State <> System.ServiceModel.CommunicationState.Closed Then gkKlijent.Abort()
         End Try
 
         ' The grid is reloaded only after a successful call, because both Catch blocks exit first.
@@ -233,7 +233,7 @@ Partial Public Class GKKUFKIFForm
         Dim mIDs As String = ""
         Dim strDPDV As String = ""
         Dim kk As Integer
-        Dim Idd As String
+        Dim idReda As String
         Dim NewDPDV As Integer = 0
 
         strDPDV = InputBox("Upišite novi broj D-PDV (KUF:0-9 KIF:0-10):", "TIP DOKUMENTA")
@@ -275,38 +275,38 @@ Partial Public Class GKKUFKIFForm
         Dim arr() As Integer = GView.GetSelectedRows
 
         For kk = 0 To arr.Length - 1
-            Idd = GView.GetRowCellValue(arr(kk), "ID")
+            idReda = GView.GetRowCellValue(arr(kk), "ID")
             If mIDs = "" Then
-                mIDs = Idd
+                mIDs = idReda
             Else
-                mIDs = mIDs & "," & Idd
+                mIDs = mIDs & "," & idReda
             End If
         Next
 
         If NullToPrazno(mIDs) = "" Then Exit Sub
 
-        Dim tt As New CloudGK.CloudGKClient
+        Dim gkKlijent As New CloudGK.CloudGKClient
 
-        tt.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
-        tt.ClientCredentials.UserName.Password = gAutoLoginPassword
-        tt.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudGK"))
+        gkKlijent.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        gkKlijent.ClientCredentials.UserName.Password = gAutoLoginPassword
+        gkKlijent.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudGK"))
 
-        Dim vv As String = String.Empty
+        Dim odgovorServisa As String = String.Empty
 
         Try
-            vv = tt.GKKUFKIFPromjenaDPDV(gFirmaGUID, mIDs, NewDPDV)
-            tt.Close()
+            odgovorServisa = gkKlijent.GKKUFKIFPromjenaDPDV(gFirmaGUID, mIDs, NewDPDV)
+            gkKlijent.Close()
 
-            If vv <> "" Then
-                MsgBox(vv)
+            If odgovorServisa <> "" Then
+                MsgBox(odgovorServisa)
             End If
 
         Catch ex As Net.WebException
             GlobalServiceMessage("classGKServisi-PopulateGridKufKif", ex.ToString)
         Catch ex As Exception
-            WarningMessage(vv & ex.ToString)
+            WarningMessage(odgovorServisa & ex.ToString)
         Finally
-            If tt.State <> System.ServiceModel.CommunicationState.Closed Then tt.Abort()
+            If gkKlijent.State <> System.ServiceModel.CommunicationState.Closed Then gkKlijent.Abort()
         End Try
 
         PopulateGW()
@@ -316,42 +316,42 @@ Partial Public Class GKKUFKIFForm
     Private Sub Izmjena_Taraba()
         Dim mIDs As String = ""
         Dim kk As Integer
-        Dim Idd As String
+        Dim idReda As String
 
         Dim arr() As Integer = GView.GetSelectedRows
 
         For kk = 0 To arr.Length - 1
-            Idd = GView.GetRowCellValue(arr(kk), "ID")
+            idReda = GView.GetRowCellValue(arr(kk), "ID")
             If mIDs = "" Then
-                mIDs = Idd
+                mIDs = idReda
             Else
-                mIDs = mIDs & "," & Idd
+                mIDs = mIDs & "," & idReda
             End If
         Next
 
         If NullToPrazno(mIDs) = "" Then Exit Sub
 
-        Dim tt As New CloudGK.CloudGKClient
+        Dim gkKlijent As New CloudGK.CloudGKClient
 
-        tt.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
-        tt.ClientCredentials.UserName.Password = gAutoLoginPassword
-        tt.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudGK"))
+        gkKlijent.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        gkKlijent.ClientCredentials.UserName.Password = gAutoLoginPassword
+        gkKlijent.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudGK"))
 
-        Dim vv As String = String.Empty
+        Dim odgovorServisa As String = String.Empty
 
         Try
             ' This change takes only the selected IDs and asks the user for no value.
-            vv = tt.GKKUFKIFPromjenaTaraba(gFirmaGUID, mIDs)
-            tt.Close()
-            If vv <> "" Then
-                MsgBox(vv)
+            odgovorServisa = gkKlijent.GKKUFKIFPromjenaTaraba(gFirmaGUID, mIDs)
+            gkKlijent.Close()
+            If odgovorServisa <> "" Then
+                MsgBox(odgovorServisa)
             End If
         Catch ex As Net.WebException
             GlobalServiceMessage("classGKServisi-Izmjena_Taraba", ex.ToString)
         Catch ex As Exception
-            WarningMessage(vv & ex.ToString)
+            WarningMessage(odgovorServisa & ex.ToString)
         Finally
-            If tt.State <> System.ServiceModel.CommunicationState.Closed Then tt.Abort()
+            If gkKlijent.State <> System.ServiceModel.CommunicationState.Closed Then gkKlijent.Abort()
         End Try
 
         PopulateGW()
