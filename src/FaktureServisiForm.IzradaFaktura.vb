@@ -170,7 +170,7 @@ Partial Public Class FaktureServisiForm
                     iOldID = row("RMZ_ID")
                     ' The new number depends on the form's warehouse and the current year, not on
                     ' the source invoice.
-                    .P03_RMZ_DOK = .DajMiNoviBrojFakture(CShort(mySkladiste), _
+                    .P03_RMZ_DOK = .DajMiNoviBrojFakture(mySkladiste, _
                                  CShort(Year(Now)), _
                                  myVrstaDokumenta, _
                                isFU, "")
