@@ -1,4 +1,0 @@
-Partial Class PLGIP1022Report
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class

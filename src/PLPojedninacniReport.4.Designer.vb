@@ -1,4 +1,0 @@
-Partial Class PLPojedninacniReport
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
