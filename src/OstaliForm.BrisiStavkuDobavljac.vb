@@ -34,8 +34,8 @@ Partial Public Class OstaliForm
         Dim x As String
         Dim selectedCount As Integer = 0
 
-        Dim aaa() As Integer = GVSta.GetSelectedRows()
-        For Each nRowIndex In aaa
+        Dim selektovaniZaBrojanje() As Integer = GVSta.GetSelectedRows()
+        For Each nRowIndex In selektovaniZaBrojanje
             selectedCount += 1
         Next
 
@@ -54,8 +54,8 @@ Partial Public Class OstaliForm
         ' gYesNo is set by ShowYesNo, and 0 means the user declined.
         If gYesNo = 0 Then Exit Sub
 
-        Dim aaa1() As Integer = GVSta.GetSelectedRows()
-        For Each nRowIndex In aaa1
+        Dim selektovaniZaBrisanje() As Integer = GVSta.GetSelectedRows()
+        For Each nRowIndex In selektovaniZaBrisanje
             ' The selected line IDs are joined into one comma-separated list, for example
             ' "12,15,20", so one Delete call removes them all.
             If IDStavkeZaBrisanje = "" Then
@@ -74,9 +74,9 @@ Partial Public Class OstaliForm
         ' never drops a line the delete call did not receive.
         classRMSta.Delete(IDStavkeZaBrisanje, 0)
 
-        Dim aaaa() As Integer = GVSta.GetSelectedRows()
+        Dim selektovaniZaUklanjanje() As Integer = GVSta.GetSelectedRows()
         Dim redoviZaBrisanje As New System.Collections.Generic.List(Of DataRow)
-        For Each nRowIndex In aaaa
+        For Each nRowIndex In selektovaniZaUklanjanje
             redoviZaBrisanje.Add(GVSta.GetDataRow(nRowIndex))
         Next
         For Each red As DataRow In redoviZaBrisanje

@@ -296,13 +296,13 @@ Partial Public Class OstaliForm
 
     Private Sub PostaviPravo(ByVal Skladiste As Int16)
         Dim xNode As DevExpress.XtraTreeList.Nodes.TreeListNode = TLV.FindNodeByFieldValue("SKL_ID", Skladiste)
-        Dim mojeprfvo As Int16 = 0
-        If xNode IsNot Nothing Then mojeprfvo = CShort(xNode.GetValue(tlvVrstaPrava))
+        Dim mojePravo As Int16 = 0
+        If xNode IsNot Nothing Then mojePravo = CShort(xNode.GetValue(tlvVrstaPrava))
         trenutnoPravo = GetUser.UserRights(gFirmaGUID).OstaliDokumenti
         ' The warehouse right only lowers the global right when it is below 2. For example, global
         ' 3 with warehouse 1 gives 1, while global 3 with warehouse 2 stays 3. A warehouse missing
         ' from the tree counts as 0.
-        If mojeprfvo < 2 AndAlso trenutnoPravo > mojeprfvo Then trenutnoPravo = mojeprfvo
+        If mojePravo < 2 AndAlso trenutnoPravo > mojePravo Then trenutnoPravo = mojePravo
     End Sub
 
 #End Region
