@@ -335,7 +335,7 @@ Partial Public Class NormativiForm
             temprows = dtZag.Select("NOZ_SIFRA='" & txtSifra2.Text.Replace("'", "''") & "' AND NOZ_ID<>" & zagid)
         End If
 
-        Dim tgm As Short
+        Dim zakljucano As Short
         ' The first match warns and returns, so only one message is shown however many rows match.
         For Each trw As DataRow In temprows
             If nozVrsta = 0 Then
@@ -362,10 +362,10 @@ Partial Public Class NormativiForm
         Cursor.Current = Cursors.WaitCursor
 
         textError = String.Empty
-        tgm = 0
+        zakljucano = 0
         ' The lock checkbox is stored in NOZ_SKLADISTE as 1 or 0. NovaStavka refuses new items
         ' when it is non-zero.
-        If ceZakljucaj.Checked Then tgm = 1
+        If ceZakljucaj.Checked Then zakljucano = 1
 
         Dim obj As DataRow
         If isNew Then
@@ -377,7 +377,7 @@ Partial Public Class NormativiForm
         End If
         ' A new header carries the temporary id from NovoZaglavlje until SnimiZagEnd replaces it.
         obj.Item("NOZ_ID") = zagid
-        obj.Item("NOZ_SKLADISTE") = tgm
+        obj.Item("NOZ_SKLADISTE") = zakljucano
         obj.Item("NOZ_SIFRA") = txtSifra2.Text
         obj.Item("NOZ_KOLICINA") = modPomocneFunkcije.FMDec(ceKolicina2.EditValue, gK)
         obj.Item("NOZ_VRSTA") = nozVrsta

@@ -208,8 +208,8 @@ Partial Public Class NormativiForm
         End If
 
         Dim RowIndex As Integer = 0
-        Dim myVariable As String = ""
-        Dim Ubojica As String
+        Dim idoviZaBrisanje As String = ""
+        Dim porukaBrisanja As String
 
         Dim br As Integer = 0
         ' Counts the selected rows. One row gets a confirmation naming its code and name, several
@@ -219,11 +219,11 @@ Partial Public Class NormativiForm
         Next
 
         If br = 1 Then
-            Ubojica = GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colNOZ_SIFRA) & " - " & GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colART_NAZIV2)
-            ShowYesNo(LR(2362, -1), Ubojica, LR(21, -1), False)
+            porukaBrisanja = GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colNOZ_SIFRA) & " - " & GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colART_NAZIV2)
+            ShowYesNo(LR(2362, -1), porukaBrisanja, LR(21, -1), False)
         ElseIf br > 1 Then
-            Ubojica = LR(1469, -1)
-            ShowYesNo(Ubojica, "", LR(21, -1), False)
+            porukaBrisanja = LR(1469, -1)
+            ShowYesNo(porukaBrisanja, "", LR(21, -1), False)
         Else
             Exit Sub
         End If
@@ -234,10 +234,10 @@ Partial Public Class NormativiForm
         End If
 
         For Each RowIndex In GVZag.GetSelectedRows()
-            If myVariable = "" Then
-                myVariable = GVZag.GetRowCellValue(RowIndex, colNOZ_ID).ToString
+            If idoviZaBrisanje = "" Then
+                idoviZaBrisanje = GVZag.GetRowCellValue(RowIndex, colNOZ_ID).ToString
             Else
-                myVariable = myVariable & "," & GVZag.GetRowCellValue(RowIndex, colNOZ_ID).ToString
+                idoviZaBrisanje = idoviZaBrisanje & "," & GVZag.GetRowCellValue(RowIndex, colNOZ_ID).ToString
             End If
         Next
         zagid = GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colNOZ_ID)
@@ -281,8 +281,8 @@ Partial Public Class NormativiForm
         End If
 
         Dim RowIndex As Integer = 0
-        Dim myVariable As String = ""
-        Dim Ubojica As String
+        Dim idoviZaBrisanje As String = ""
+        Dim porukaBrisanja As String
 
         Dim br As Integer = 0
         For Each RowIndex In GVSta.GetSelectedRows()
@@ -290,11 +290,11 @@ Partial Public Class NormativiForm
         Next
 
         If br = 1 Then
-            Ubojica = GVSta.GetFocusedRowCellValue(colNOS_SIFRA) & " - " & GVSta.GetFocusedRowCellValue(colART_NAZIV)
-            ShowYesNo(LR(2362, -1), Ubojica, LR(21, -1), False)
+            porukaBrisanja = GVSta.GetFocusedRowCellValue(colNOS_SIFRA) & " - " & GVSta.GetFocusedRowCellValue(colART_NAZIV)
+            ShowYesNo(LR(2362, -1), porukaBrisanja, LR(21, -1), False)
         ElseIf br > 1 Then
-            Ubojica = LR(1469, -1)
-            ShowYesNo(Ubojica, "", LR(21, -1), False)
+            porukaBrisanja = LR(1469, -1)
+            ShowYesNo(porukaBrisanja, "", LR(21, -1), False)
         Else
             Exit Sub
         End If
@@ -305,16 +305,16 @@ Partial Public Class NormativiForm
 
         ' Builds a comma-separated id list for DeleteStaNorm, for example "12,15,20".
         For Each RowIndex In GVSta.GetSelectedRows()
-            If myVariable = "" Then
-                myVariable = GVSta.GetRowCellValue(RowIndex, colNOS_ID).ToString
+            If idoviZaBrisanje = "" Then
+                idoviZaBrisanje = GVSta.GetRowCellValue(RowIndex, colNOS_ID).ToString
             Else
-                myVariable = myVariable & "," & GVSta.GetRowCellValue(RowIndex, colNOS_ID).ToString
+                idoviZaBrisanje = idoviZaBrisanje & "," & GVSta.GetRowCellValue(RowIndex, colNOS_ID).ToString
             End If
         Next
         staid = GVSta.GetFocusedRowCellValue(colNOS_ID)
         myFasRowIndex = GVSta.FocusedRowHandle
 
-        classServisiRM.DeleteStaNorm(myVariable)
+        classServisiRM.DeleteStaNorm(idoviZaBrisanje)
 
         For Each drSta As DataRow In Array.ConvertAll(GVSta.GetSelectedRows(), Function(h As Integer) GVSta.GetDataRow(h))
             dtSta.Rows.Remove(drSta)
