@@ -38,12 +38,12 @@ Partial Public Class NarudzbeDobavForm
                 Exit Sub
             End Try
 
-            Dim NewPupdv As New ExportToExcelForm
-            NewPupdv.myPosiljac = "NarudzbeDobavForm"
+            Dim exportForma As New ExportToExcelForm
+            exportForma.myPosiljac = "NarudzbeDobavForm"
             ' A copy is handed over because Show returns at once and inDT is disposed right after.
-            NewPupdv.inDT = inDT.Copy
+            exportForma.inDT = inDT.Copy
 
-            NewPupdv.Show()
+            exportForma.Show()
 
             inDT.Dispose()
 
@@ -184,8 +184,8 @@ Partial Public Class NarudzbeDobavForm
             If isNew Then
                 ' BeginInvoke runs OsvjeziToDo on a thread-pool thread, so the save does not wait
                 ' for it. Only new headers trigger it.
-                Dim proceesDele As ToDoDelegat = New ToDoDelegat(AddressOf OsvjeziToDo)
-                proceesDele.BeginInvoke(Nothing, Nothing)
+                Dim osvjeziDelegat As ToDoDelegat = New ToDoDelegat(AddressOf OsvjeziToDo)
+                osvjeziDelegat.BeginInvoke(Nothing, Nothing)
                 ButtonsEnabled()
             End If
             LockBasicWindow(0)
