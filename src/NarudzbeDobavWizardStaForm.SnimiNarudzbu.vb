@@ -107,8 +107,8 @@ Partial Public Class NarudzbeDobavWizardStaForm
             ' view.
             sb.AppendLine("-------------------------------------------------------------")
             sb.AppendLine("                " & Year(Now) - 1 & "                            " & Year(Now))
-            Dim prod, nab, iprod, iamr As Decimal
-            Dim amr As Decimal = 0, sumProd As Decimal = 0, sumIamr As Decimal = 0, sumIprod As Decimal = 0
+            Dim prod, nab, iprod, inab As Decimal
+            Dim sumNab As Decimal = 0, sumProd As Decimal = 0, sumInab As Decimal = 0, sumIprod As Decimal = 0
             For i = 0 To ULDT.Rows.Count - 1
                 nab = ULDT.Rows(i).Item("ULAZ")
                 prod = ULDT.Rows(i).Item("IZLAZ")
@@ -116,7 +116,7 @@ Partial Public Class NarudzbeDobavWizardStaForm
                     ' Both tables are built with months 01 to 12 in the same order, so every month
                     ' finds its match.
                     If IsDT.Rows(j).Item("PERIOD") = ULDT.Rows(i).Item("PERIOD") Then
-                        iamr = IsDT.Rows(j).Item("ULAZ")
+                        inab = IsDT.Rows(j).Item("ULAZ")
                         iprod = IsDT.Rows(j).Item("IZLAZ")
                         Exit For
                     End If
@@ -127,22 +127,22 @@ Partial Public Class NarudzbeDobavWizardStaForm
                 sb.Append(FormatNumber(prod, 0).ToString.PadLeft(11, " "))
                 sb.Append("      ")
                 sb.Append(ULDT.Rows(i).Item("PERIOD") & ":")
-                sb.Append(FormatNumber(iamr, 0).ToString.PadLeft(11, " "))
+                sb.Append(FormatNumber(inab, 0).ToString.PadLeft(11, " "))
                 sb.Append("  ")
                 sb.AppendLine(FormatNumber(iprod, 0).ToString.PadLeft(11, " "))
-                amr = amr + nab
+                sumNab = sumNab + nab
                 sumProd = sumProd + prod
-                sumIamr = sumIamr + iamr
+                sumInab = sumInab + inab
                 sumIprod = sumIprod + iprod
 
             Next i
             sb.AppendLine("-------------------------------------------------------------")
             sb.Append("SUM")
-            sb.Append(FormatNumber(amr, 0).ToString.PadLeft(11, " "))
+            sb.Append(FormatNumber(sumNab, 0).ToString.PadLeft(11, " "))
             sb.Append("  ")
             sb.Append(FormatNumber(sumProd, 0).ToString.PadLeft(11, " "))
             sb.Append("         ")
-            sb.Append(FormatNumber(sumIamr, 0).ToString.PadLeft(11, " "))
+            sb.Append(FormatNumber(sumInab, 0).ToString.PadLeft(11, " "))
             sb.Append("  ")
             sb.AppendLine(FormatNumber(sumIprod, 0).ToString.PadLeft(11, " "))
             If globDS.Tables.Contains("ZadnjaNabavka") = True Then
