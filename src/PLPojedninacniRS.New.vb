@@ -337,7 +337,7 @@ Partial Public Class PLPojedninacniRS
         End If
 
         Dim oddana As String = ""
-        Dim odoana As String = ""
+        Dim doDana As String = ""
 
         ' The dates are built as dd.MM.yyyy strings by hand, with the month padded to two digits.
         oddana = "01." & sMjesec.ToString.PadLeft(2, CChar("0")) & "." & GODINA.ToString
@@ -346,21 +346,21 @@ Partial Public Class PLPojedninacniRS
         ' gives "29." and any other year "28.".
         Select Case sMjesec
             Case 4, 6, 9, 11
-                odoana = "30."
+                doDana = "30."
             Case 2
                 If Date.IsLeapYear(GODINA) Then
-                    odoana = "29."
+                    doDana = "29."
                 Else
-                    odoana = "28."
+                    doDana = "28."
                 End If
             Case Else
-                odoana = "31."
+                doDana = "31."
         End Select
 
-        odoana = odoana & sMjesec.ToString.PadLeft(2, CChar("0")) & "." & GODINA.ToString
+        doDana = doDana & sMjesec.ToString.PadLeft(2, CChar("0")) & "." & GODINA.ToString
 
         Me.txtOdDana.Text = oddana
-        Me.txtDoDana.Text = odoana
+        Me.txtDoDana.Text = doDana
 
         Me.txtFirma1.Text = GetFirma().FirmaIme
         Me.txtFirma2.Text = GetFirma().Adresa & "," & GetFirma().GradIme
