@@ -199,21 +199,21 @@ Partial Module modPomocneFunkcije
         Dim sHead As String = ""
         Dim sHelp As String = ""
         Dim Sb As New System.Text.StringBuilder
-        Dim Crap As String = ""
+        Dim naslovKolone As String = ""
         Dim MyData As Byte()
         ' If the view is Nothing or has no rows, no header is built either. With Head set, the
         ' file then contains only a line break.
         If GV Is Nothing = False Then
             If GV.RowCount > 0 Then
                 For CtrCol As Integer = 0 To GV.VisibleColumns.Count - 1
-                    Crap = SafeCap(GV.VisibleColumns(CtrCol).Caption)
-                    If Crap = "" Then
-                        Crap = SafeCap(GV.VisibleColumns(CtrCol).FieldName)
+                    naslovKolone = SafeCap(GV.VisibleColumns(CtrCol).Caption)
+                    If naslovKolone = "" Then
+                        naslovKolone = SafeCap(GV.VisibleColumns(CtrCol).FieldName)
                     End If
                     If sHead = "" Then
-                        sHead = Crap
+                        sHead = naslovKolone
                     Else
-                        sHead = sHead & Deli & Crap
+                        sHead = sHead & Deli & naslovKolone
                     End If
                 Next
                 For CtrRow As Integer = 0 To GV.DataRowCount - 1
@@ -282,20 +282,20 @@ Partial Module modPomocneFunkcije
         Dim sHead As String = ""
         Dim sHelp As String = ""
         Dim Sb As New System.Text.StringBuilder
-        Dim Crap As String = ""
+        Dim naslovKolone As String = ""
         Dim MyData As Byte()
         If GV Is Nothing = False Then
             If GV.RowCount > 0 Then
                 If saZaglavljem = True Then
                     For CtrCol As Integer = 0 To GV.VisibleColumns.Count - 1
-                        Crap = SafeCap(GV.VisibleColumns(CtrCol).Caption)
-                        If Crap = "" Then
-                            Crap = SafeCap(GV.VisibleColumns(CtrCol).FieldName)
+                        naslovKolone = SafeCap(GV.VisibleColumns(CtrCol).Caption)
+                        If naslovKolone = "" Then
+                            naslovKolone = SafeCap(GV.VisibleColumns(CtrCol).FieldName)
                         End If
                         If sHead = "" Then
-                            sHead = Crap
+                            sHead = naslovKolone
                         Else
-                            sHead = sHead & "," & Crap
+                            sHead = sHead & "," & naslovKolone
                         End If
                     Next
                 End If

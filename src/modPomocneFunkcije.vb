@@ -37,7 +37,7 @@ Partial Module modPomocneFunkcije
         Dim staVrTekuce As String = ""
         Dim param As OleDb.OleDbParameter
         Dim nadjenkolona As Boolean = False
-        Dim formatUpstu As Boolean = False
+        Dim konekcijaOtvorena As Boolean = False
         If GVColums IsNot Nothing Then
             ' This loop runs backwards because RemoveAt shifts later columns down. Going forwards
             ' would skip the column after each removed one.
@@ -74,18 +74,18 @@ Partial Module modPomocneFunkcije
             Try
                 excelConnection = New OleDb.OleDbConnection(strCon2007)
                 excelConnection.Open()
-                formatUpstu = True
+                konekcijaOtvorena = True
             Catch excf As Exception
                 Try
                     excelConnection = New OleDb.OleDbConnection(strCon2007ml)
                     excelConnection.Open()
-                    formatUpstu = True
+                    konekcijaOtvorena = True
                 Catch excf1 As Exception
                     ' If this last attempt fails too, its exception leaves the Sub uncaught and
                     ' nothing is written.
                     excelConnection = New OleDb.OleDbConnection(strCon1000)
                     excelConnection.Open()
-                    formatUpstu = True
+                    konekcijaOtvorena = True
                 End Try
             End Try
 
@@ -93,20 +93,20 @@ Partial Module modPomocneFunkcije
             Try
                 excelConnection = New OleDb.OleDbConnection(strCon1000)
                 excelConnection.Open()
-                formatUpstu = True
+                konekcijaOtvorena = True
             Catch exx As Exception
                 Try
                     excelConnection = New OleDb.OleDbConnection(strCon2007ml)
                     excelConnection.Open()
-                    formatUpstu = True
+                    konekcijaOtvorena = True
                 Catch excf1 As Exception
                     excelConnection = New OleDb.OleDbConnection(strCon2007)
                     excelConnection.Open()
-                    formatUpstu = True
+                    konekcijaOtvorena = True
                 End Try
             End Try
         End If
-        If formatUpstu = False Then
+        If konekcijaOtvorena = False Then
             MsgBox(" Greška Excel 1000")
             Exit Sub
         End If
@@ -275,7 +275,7 @@ Partial Module modPomocneFunkcije
         Dim staVrTekuce As String = ""
         Dim param As OleDb.OleDbParameter
         Dim nadjenkolona As Boolean = False
-        Dim formatUpstu As Boolean = False
+        Dim konekcijaOtvorena As Boolean = False
         If GVColums IsNot Nothing Then
             For i = DT.Columns.Count - 1 To 0 Step -1
                 nadjenkolona = False
@@ -307,22 +307,22 @@ Partial Module modPomocneFunkcije
                 Case 0 ' Jet 4.0, Excel 8.0
                     excelConnection = New OleDb.OleDbConnection(strCon1000)
                     excelConnection.Open()
-                    formatUpstu = True
+                    konekcijaOtvorena = True
                 Case 1 ' xml
                     excelConnection = New OleDb.OleDbConnection(strCon2007ml)
                     excelConnection.Open()
-                    formatUpstu = True
+                    konekcijaOtvorena = True
                 Case 2 ' xlsx
                     excelConnection = New OleDb.OleDbConnection(strCon2007)
                     excelConnection.Open()
-                    formatUpstu = True
+                    konekcijaOtvorena = True
             End Select
         Catch x As Exception
             MsgBox(x.Message)
             Exit Sub
         End Try
         ' A VrstaJet outside 0 to 2 matches no Case, so it ends here without writing.
-        If formatUpstu = False Then
+        If konekcijaOtvorena = False Then
             MsgBox(" Greška Excel 1000")
             Exit Sub
         End If
