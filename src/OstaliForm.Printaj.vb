@@ -25,7 +25,6 @@ Partial Public Class OstaliForm
 
         Dim myFAZ As String = ""
         Dim mySort As String = ""
-        Dim mySortGovno As String = ""
         myFAZ = GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colRMZ_ID).ToString
 
         'NAXT naxt
@@ -167,7 +166,6 @@ Partial Public Class OstaliForm
 
         Dim myFAZ As String = ""
         Dim mySort As String = ""
-        Dim mySortGovno As String = ""
         myFAZ = GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colRMZ_ID).ToString
 
         Dim tipSort As String = ""
