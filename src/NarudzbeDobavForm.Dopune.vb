@@ -30,7 +30,7 @@ Partial Public Class NarudzbeDobavForm
         GCBar.DataSource = Nothing
         If classArtikal.cacheArtikalBarkodovi Is Nothing OrElse classArtikal.cacheArtikalBarkodovi.Rows.Count = 0 Then Exit Sub
         Dim redovi = From bar In classArtikal.cacheArtikalBarkodovi
-                     Where CStr(bar("ART_SIFRA")) = CStr(Sifra)
+                     Where CStr(bar("ART_SIFRA")) = Sifra
                      Select bar
         If redovi.Any() Then
             GCBar.DataSource = redovi.CopyToDataTable()
