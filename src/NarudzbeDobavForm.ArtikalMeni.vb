@@ -225,7 +225,7 @@ Partial Public Class NarudzbeDobavForm
         xDTGodine.Rows.Add(drDnevnik)
         ' Years are loaded on a background thread only when online. Until the callback merges
         ' them, only the Dnevnik row is listed.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim aPopulateCboGodina As New classRMZag With {.ClientForm = Me, .P09_RMZ_VD = _vrstaDokumenta}
             aPopulateCboGodina.CallClientCallback = New PravilaIzvodaDelegat(AddressOf DisplayDataGodine)
             GodineThread = New Threading.Thread(AddressOf aPopulateCboGodina.PopulateCBOGodinaSamoGodine)

@@ -113,7 +113,7 @@ Partial Public Class NarudzbeDobavForm
             clZag.IzmjeniDataRow(clZag, GVZag.GetDataRow(myFazRowIndex))
         End If
         ' As the calculation's save: the chosen contract's lines price the lines entered next.
-        If gOnlineOffLine = 1 AndAlso CInt(NullToNula(GLETenderi.EditValue)) <> 0 Then NapuniUgovorneStavke(CInt(GLETenderi.EditValue))
+        If gOnlineOffLine = OnlineOffLine.OnLine AndAlso CInt(NullToNula(GLETenderi.EditValue)) <> 0 Then NapuniUgovorneStavke(CInt(GLETenderi.EditValue))
         Return True
     End Function
 
@@ -207,7 +207,7 @@ Partial Public Class NarudzbeDobavForm
             Return False
         End If
         ShowYesNo(LR(2362, -1), opis, LR(21, -1), False)
-        Return gYesNo <> 0
+        Return gYesNo <> ENUM_YES_NO.NO
     End Function
 
 #Region "Handlers"

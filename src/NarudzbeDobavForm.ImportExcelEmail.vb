@@ -50,7 +50,7 @@ Partial Public Class NarudzbeDobavForm
 
     Private Sub btnImportExcel_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnImportExcel.ItemClick
         ' Import needs the cloud service, so it is blocked when offline.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             ' Proceed only when a real header row is focused. Int32.MinValue is the grid's invalid
             ' row handle and -2147483646 its auto-filter row, and neither has an order ID to
             ' import into.

@@ -504,7 +504,7 @@ Partial Public Class NarudzbeDobavForm
                 PopulateGridStavke(GVZag.GetRowCellValue(e.FocusedRowHandle, Me.colRMZ_ID))
                 ' Contract items are loaded only when gOnlineOffLine is 1 and the order has a
                 ' non-zero contract ID. NullToNula turns an empty contract ID into 0.
-                If gOnlineOffLine = 1 Then
+                If gOnlineOffLine = OnlineOffLine.OnLine Then
                     If NullToNula(GVZag.GetRowCellValue(e.FocusedRowHandle, Me.colRMZ_REAL_UGOVORID)) <> 0 Then
                         NapuniUgovorneStavke(GVZag.GetRowCellValue(e.FocusedRowHandle, Me.colRMZ_REAL_UGOVORID))
                     End If
