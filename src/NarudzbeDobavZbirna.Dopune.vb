@@ -82,7 +82,7 @@ Partial Public Class NarudzbeDobavZbirna
         If isArhivska OrElse GVSta.FocusedRowHandle < 0 Then Exit Sub
         Dim r As DataRow = GVSta.GetDataRow(GVSta.FocusedRowHandle)
         ShowYesNo(r("NAS_SIFRA") & " - " & r("ART_NAZIV"), "?", "", True)
-        If gYesNo <> 1 Then Exit Sub
+        If gYesNo <> ENUM_YES_NO.YES Then Exit Sub
         Dim ws As New CloudRMServisi4.CloudRMServisi4Client
         ws.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
         ws.ClientCredentials.UserName.Password = gAutoLoginPassword
