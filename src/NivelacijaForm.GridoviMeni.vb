@@ -33,7 +33,7 @@ Partial Public Class NivelacijaForm
 
         ' Years are loaded on a background thread only when online. They reach the table later
         ' through DisplayDataGodine.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim ClGodine As New classRMZag
             ClGodine.ClientForm = Me
             ClGodine.P09_RMZ_VD = _vrstaDokumenta

@@ -145,7 +145,7 @@ Partial Public Class NivelacijaForm
                 SetHourGlass(True)
                 ' The service is called only when gOnlineOffLine = 1. Otherwise the user is
                 ' warned.
-                If gOnlineOffLine = 1 Then
+                If gOnlineOffLine = OnlineOffLine.OnLine Then
                     Dim myResult As String = ""
                     Dim USAOJE As Boolean = False
                     Dim cls As New LineWin.CloudRM.CloudRMClient
@@ -190,14 +190,14 @@ Partial Public Class NivelacijaForm
 
     Private Sub Knjizi()
         ' Posting needs gOnlineOffLine = 1. A value of 0 warns, and any other value does nothing.
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             WarningMessage(LR(2746, -1))
             Exit Sub
         End If
 
         If Me.GVZag.RowCount = 0 OrElse (Me.GVZag.FocusedRowHandle = GridControl.InvalidRowHandle Or Me.GVZag.FocusedRowHandle = GridControl.AutoFilterRowHandle) Then Exit Sub
         If Me.btnKnjizi.Enabled = False Then Exit Sub
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             ' A result of 1 shows a warning and ends the whole application. End stops the process
             ' at once, so nothing after it runs.
             Dim dokument As Integer = MoguLiDodatiRekord()

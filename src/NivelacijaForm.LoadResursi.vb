@@ -24,7 +24,7 @@ Partial Public Class NivelacijaForm
         Check_Available("tblObrJed,tblArtikli,tblSkladCijene,tblTarife")
 
         ' offLine
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             Try
                 ' A failure to merge the offline cache is swallowed, so the form still opens with
                 ' whatever the cache already held.

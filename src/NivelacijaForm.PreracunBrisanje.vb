@@ -213,7 +213,7 @@ Partial Public Class NivelacijaForm
         ' row.
         If GVZag.FocusedRowHandle = Integer.MinValue Or GVZag.FocusedRowHandle = -2147483646 Then Exit Sub
 
-        If modConstants.gOnlineOffLine = 0 Then
+        If modConstants.gOnlineOffLine = OnlineOffLine.OffLine Then
             ' Opcija nije dostupna u Offline modu rada!
             OpcijaNijeDostupnaUOffLine()
             Exit Sub
@@ -240,7 +240,7 @@ Partial Public Class NivelacijaForm
         End If
 
         ' The answer to ShowYesNo is read from gYesNo, and 0 cancels.
-        If modConstants.gYesNo = 0 Then Exit Sub
+        If modConstants.gYesNo = ENUM_YES_NO.NO Then Exit Sub
 
         Dim dokumentImaUVozilu As Boolean = False
         ' The ids are joined as "1,2,3". One selected document with RMZ_DDC filled marks the whole
@@ -289,7 +289,7 @@ Partial Public Class NivelacijaForm
         ' A line can only be deleted while both a document and a line are focused on real rows.
         If GVSta.FocusedRowHandle = Integer.MinValue Or GVSta.FocusedRowHandle = -2147483646 Then Exit Sub
 
-        If modConstants.gOnlineOffLine = 0 Then
+        If modConstants.gOnlineOffLine = OnlineOffLine.OffLine Then
             ' Opcija nije dostupna u Offline modu rada!
             OpcijaNijeDostupnaUOffLine()
             Exit Sub
@@ -314,7 +314,7 @@ Partial Public Class NivelacijaForm
             Exit Sub
         End If
 
-        If modConstants.gYesNo = 0 Then Exit Sub
+        If modConstants.gYesNo = ENUM_YES_NO.NO Then Exit Sub
 
         For Each myRowIndex In GVSta.GetSelectedRows
             If broj_stavke = "" Then

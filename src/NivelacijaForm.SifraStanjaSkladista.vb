@@ -79,7 +79,7 @@ Partial Public Class NivelacijaForm
                         ShowYesNo(LR(1502), LR(1503), LR(21), False)
                         ' If gYesNo is left at 0, the code is cleared and focus stays in the
                         ' editor.
-                        If gYesNo = 0 Then
+                        If gYesNo = ENUM_YES_NO.NO Then
                             ed.EditValue = String.Empty
                             lbnSifra.Text = String.Empty
                             e.Cancel = True
@@ -121,7 +121,7 @@ Partial Public Class NivelacijaForm
 #Region "SaldoStanje"
     Private Sub PopulateStanjaArtiklaPoSkladistima(ZaSifru As String)
         ' Stock is fetched only when gOnlineOffLine is 1; otherwise the fields keep their values.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             ' For this item kind, stock is shown as zero with no lookup.
             If myArtikalStruktura.Vrsta = "347" Then
                 txtKnjigStanje.Text = FMDec(0, gK)

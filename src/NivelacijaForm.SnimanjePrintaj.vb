@@ -84,7 +84,7 @@ Partial Public Class NivelacijaForm
             ' On the online path the save runs on a background thread, so result stays True here
             ' whatever the server does. The real outcome arrives later in SnimiZagEnd, which finds
             ' the grid row by the ID it had before saving.
-            If gOnlineOffLine = 1 Then
+            If gOnlineOffLine = OnlineOffLine.OnLine Then
                 Dim clSaveZ As New classRMSnimiZagAsync(Me, isNew, clZag, Name.ToLower, "", "")
                 clSaveZ.iTip = 0
                 clSaveZ.pomocniDT = Nothing
@@ -255,7 +255,7 @@ Partial Public Class NivelacijaForm
             .F03_AGP_NAZIV = myArtikalStruktura.GrupaNaziv
             .F10_RMS_MARZAPOS = CDec(txtMarzaPos.Text)
         End With
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim clSaveS As New classRMSnimiStaAsync(Me, isNew, String.Empty, clSta, Me.Name)
             clSaveS.iTip = 0
             clSaveS.pomocniDS = Nothing
