@@ -353,7 +353,7 @@ Partial Public Class NormativiForm
         ' focus goes back to the quantity.
         If nozVrsta = 0 AndAlso ceKolicina2.EditValue > 1 Then
             modPomocneFunkcije.ShowYesNo(modPomocneFunkcije.LR(1922), modPomocneFunkcije.LR(1923), "lorneTra EDI", False)
-            If gYesNo = 0 Then
+            If gYesNo = ENUM_YES_NO.NO Then
                 ceKolicina2.Focus()
                 Exit Function
             End If

@@ -229,7 +229,7 @@ Partial Public Class NormativiForm
         End If
 
         ' gYesNo = 0 means the user answered No.
-        If gYesNo = 0 Then
+        If gYesNo = ENUM_YES_NO.NO Then
             Exit Sub
         End If
 
@@ -299,7 +299,7 @@ Partial Public Class NormativiForm
             Exit Sub
         End If
 
-        If gYesNo = 0 Then
+        If gYesNo = ENUM_YES_NO.NO Then
             Exit Sub
         End If
 
@@ -600,7 +600,7 @@ Partial Public Class NormativiForm
                     ' gYesNo = 0 means the user declined the duplicate. The code is then cleared
                     ' and e.Cancel keeps focus in the field. If the user accepts, the duplicate
                     ' code is kept.
-                    If gYesNo = 0 Then
+                    If gYesNo = ENUM_YES_NO.NO Then
                         txt.EditValue = String.Empty            '11.03.2020
                         lbnNaziv.Text = String.Empty
                         e.Cancel = True

@@ -127,7 +127,7 @@ Partial Public Class NormativiForm
 
         ShowYesNo("Ova opcija će printati direktno na printer sve normative sa gornje liste.", "Da li ste sigurni da želite nastaviti?", "POTVRDA")
         ' gYesNo = 0 is the No answer. Nothing is printed.
-        If gYesNo = 0 Then
+        If gYesNo = ENUM_YES_NO.NO Then
             Exit Sub
         End If
 
