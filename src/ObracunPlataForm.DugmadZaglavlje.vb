@@ -361,7 +361,7 @@ Partial Public Class ObracunPlataForm
         ' declining a header with a payment date leaves both as they are.
         If Not String.IsNullOrWhiteSpace(txtPLZ_DATUMISPLATE.Text) Then
             ShowYesNo(LR(928), "", "lorneTra EDI", False)
-            If gYesNo = 0 Then Exit Sub
+            If gYesNo = ENUM_YES_NO.NO Then Exit Sub
         End If
         ' The row index and the edit mode are recorded only after the user confirms.
         myZagRowIndex = GVObracuni.FocusedRowHandle
@@ -402,7 +402,7 @@ Partial Public Class ObracunPlataForm
         ' A null date cell is treated as empty, so only a set payment date triggers the question.
         If Not String.IsNullOrWhiteSpace(NullToPrazno(GVObracuni.GetFocusedRowCellValue(colPLZ_DATUMISPLATE))) Then
             ShowYesNo(LR(928), "", "lorneTra EDI", False)
-            If gYesNo = 0 Then Exit Sub
+            If gYesNo = ENUM_YES_NO.NO Then Exit Sub
         End If
 
         staID = GVSta.GetRowCellValue(GVSta.FocusedRowHandle, colPLS_ID)
