@@ -98,7 +98,7 @@ Partial Public Class Obrazac1450Form
         If Not btnBrisi.Enabled OrElse GView.FocusedRowHandle < 0 Then Return
         Dim br As String = NullToPrazno(GView.GetFocusedRowCellValue("04BR"))
         ShowYesNo(LR(2362) & " " & br, "", LR(21), False)
-        If gYesNo = 0 Then Return
+        If gYesNo = ENUM_YES_NO.NO Then Return
         If Pozovi(Servis(), Function(ws) If(ws.Obrazac1450_Brisi(gFirmaGUID, br), String.Empty, LR(21) & ": " & br), "Obrazac1450Form-Brisi") Then PopulateGrid()
     End Sub
 
