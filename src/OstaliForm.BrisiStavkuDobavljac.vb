@@ -28,7 +28,7 @@ Partial Public Class OstaliForm
         If (GVZag.FocusedRowHandle = Integer.MinValue Or GVZag.FocusedRowHandle = -2147483646) Then Exit Sub
         If (GVSta.FocusedRowHandle = Integer.MinValue Or GVSta.FocusedRowHandle = -2147483646) Then Exit Sub
         ' When gOnlineOffLine is 0, deletion is not offered.
-        If gOnlineOffLine = 0 Then OpcijaNijeDostupnaUOffLine() : Exit Sub
+        If gOnlineOffLine = OnlineOffLine.OffLine Then OpcijaNijeDostupnaUOffLine() : Exit Sub
         Dim nRowIndex As Integer = 0
         Dim IDStavkeZaBrisanje As String = ""
         Dim x As String
@@ -52,7 +52,7 @@ Partial Public Class OstaliForm
         End If
 
         ' gYesNo is set by ShowYesNo, and 0 means the user declined.
-        If gYesNo = 0 Then Exit Sub
+        If gYesNo = ENUM_YES_NO.NO Then Exit Sub
 
         Dim selektovaniZaBrisanje() As Integer = GVSta.GetSelectedRows()
         For Each nRowIndex In selektovaniZaBrisanje
@@ -261,7 +261,7 @@ Partial Public Class OstaliForm
         Dim brojStavki As Integer
         Dim cijenaIzmedjuRigota As Decimal
 
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
 
             brojStavki = GCSta.DataSource.Rows.Count
 

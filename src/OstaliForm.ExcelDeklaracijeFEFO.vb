@@ -70,7 +70,7 @@ Partial Public Class OstaliForm
 						MyNotePad(msg)
 						ShowYesNo("Ne postoje šifre u Cijenama za ovo skladište.", "Da li ste sigurni da želite nastaviti sa Importom?", "UPOZORENJE", False)
 						' gYesNo = 0 is the "No" answer, which aborts the import.
-						If gYesNo = 0 Then SetHourGlass(False) : Exit Sub
+						If gYesNo = ENUM_YES_NO.NO Then SetHourGlass(False) : Exit Sub
 					End If
 
 					Cursor.Current = Cursors.WaitCursor
@@ -379,7 +379,7 @@ Partial Public Class OstaliForm
 	Private Sub PopulateStanjaArtiklaNaSkladistu(ByVal ZaSifru As String)
 		' Stock is loaded only when gOnlineOffLine = 1. Otherwise the labels keep their previous
 		' text.
-		If gOnlineOffLine = 1 Then
+		If gOnlineOffLine = OnlineOffLine.OnLine Then
 			' Items of kind "347" show "-" instead of stock.
 			If myArtikalStruktura.Vrsta = "347" Then
 				lbnKnjigStanje1.Text = "-"

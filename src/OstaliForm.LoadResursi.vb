@@ -42,7 +42,7 @@ Partial Public Class OstaliForm
         Resursi()
         ' Only in offline mode is the cached RM data merged in. A failed merge is ignored, and the
         ' form opens with whatever the offline cache already held.
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             Try
                 ' The copy is merged, so the cache entry itself is not tied to cachoRM.
                 classRMOffLine.cachoRM.Merge(XML_Cache("RM").Copy())

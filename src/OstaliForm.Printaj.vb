@@ -28,7 +28,7 @@ Partial Public Class OstaliForm
         myFAZ = GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colRMZ_ID).ToString
 
         'NAXT naxt
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             ' This counts every row of the bound table, not the grid's visible rows, so an active
             ' grid filter does not by itself cause a mismatch with the stored count.
             Dim recCount As Integer = CType(GCSta.DataSource, DataTable).Rows.Count
@@ -281,7 +281,7 @@ Partial Public Class OstaliForm
                 Dim nazivObrasca As String
 
                 ' The expiry-date check guards only the receipt lists; labels print without it.
-                If gOnlineOffLine = 1 Then
+                If gOnlineOffLine = OnlineOffLine.OnLine Then
 
                     If GetFirma.PracenjeFEFO = 4 Then
                         myMasina = classServisiRM.FEFO4_ProvjeraUnesenePomocneEvidencije_Kalk_PRI(GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colRMZ_ID), 0, _vrstaDokumenta)

@@ -209,7 +209,7 @@ Partial Public Class OstaliForm
     Private Sub btnOdLagera_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnOdLagera.ItemClick
         ShowYesNo("Ova opcija će kreirati stavke (šifra/količina) od lagera (stanje) na dan sa zaglavlja.", LR(2154), LR(21), False)
         ' gYesNo = 0 means the user declined.
-        If gYesNo = 0 Then Return
+        If gYesNo = ENUM_YES_NO.NO Then Return
 
         Dim myID As Integer = 0
         Dim myMsg As String = ""
@@ -409,7 +409,7 @@ Partial Public Class OstaliForm
             .F13_PARTNERNAZIV = lbnDobavljac.Text
         End With '' clZag
 
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             ' OnLine
             Dim myAsyncClass As New classRMSnimiZagAsync(Me, isNew, clZag, Me.Name.ToLower, "", "")
             ' dodam vars koje mi nedostaju

@@ -13,7 +13,7 @@ Partial Public Class OstaliForm
         Select Case Ulaz
             Case 1
                 ' Kalkulacija nabavne vrijednosti iz databaze u serijski broj - prema datumu PS
-                If gOnlineOffLine = 1 Then
+                If gOnlineOffLine = OnlineOffLine.OnLine Then
                     SetHourGlass(True)
                     ' Cases 1 to 3 and 7 pass myStaID = -1 for the whole document. Cases 4 to 6
                     ' and 8 pass the focused item. myTIP selects the method: 0 by opening-balance
@@ -25,14 +25,14 @@ Partial Public Class OstaliForm
 
             Case 2
                 ' Kalkulacija nabavne vrijednosti iz databaze u serijski broj - zadnji ulaz
-                If gOnlineOffLine = 1 Then
+                If gOnlineOffLine = OnlineOffLine.OnLine Then
                     SetHourGlass(True)
                     Dim myForm As New EvidencijaSerBrForm With {.MdiParent = Me.MdiParent, .myTIP = 1, .myStaID = -1, .myZagID = CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID)), .myKonto = CType(GVZag.GetFocusedRowCellValue(colRMZ_SKLADISTE), Int16), .myDok = CType(GVZag.GetFocusedRowCellValue(colRMZ_DOK), String), .myDatDok = CDate(GVZag.GetFocusedRowCellValue(colRMZ_DATDOK)), .myVD = _vrstaDokumenta}
                     myForm.Show()
                 End If
             Case 3
                 ' Kalkulacija nabavne vrijednosti iz databaze u serijski broj - po FIFO principu
-                If gOnlineOffLine = 1 Then
+                If gOnlineOffLine = OnlineOffLine.OnLine Then
                     SetHourGlass(True)
                     Dim myForm As New EvidencijaSerBrForm With {.MdiParent = Me.MdiParent, .myTIP = 2, .myStaID = -1, .myZagID = CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID)), .myKonto = CType(GVZag.GetFocusedRowCellValue(colRMZ_SKLADISTE), Int16), .myDok = CType(GVZag.GetFocusedRowCellValue(colRMZ_DOK), String), .myDatDok = CDate(GVZag.GetFocusedRowCellValue(colRMZ_DATDOK)), .myVD = _vrstaDokumenta}
                     myForm.Show()
@@ -40,7 +40,7 @@ Partial Public Class OstaliForm
 
             Case 4
                 ' Kalkulacija nabavne vrijednosti iz databaze u serijski broj - prema datumu PS
-                If gOnlineOffLine = 1 Then
+                If gOnlineOffLine = OnlineOffLine.OnLine Then
                     SetHourGlass(True)
                     Dim myForm As New EvidencijaSerBrForm With {.MdiParent = Me.MdiParent, .myTIP = 0, .myStaID = CInt(GVSta.GetFocusedRowCellValue(colRMS_ID)), .myZagID = CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID)), .myKonto = CType(GVZag.GetFocusedRowCellValue(colRMZ_SKLADISTE), Int16), .myDok = CType(GVZag.GetFocusedRowCellValue(colRMZ_DOK), String), .myDatDok = CDate(GVZag.GetFocusedRowCellValue(colRMZ_DATDOK)), .myVD = _vrstaDokumenta}
                     myForm.Show()
@@ -48,28 +48,28 @@ Partial Public Class OstaliForm
 
             Case 5
                 ' Kalkulacija nabavne vrijednosti iz databaze u serijski broj - zadnji ulaz
-                If gOnlineOffLine = 1 Then
+                If gOnlineOffLine = OnlineOffLine.OnLine Then
                     SetHourGlass(True)
                     Dim myForm As New EvidencijaSerBrForm With {.MdiParent = Me.MdiParent, .myTIP = 1, .myStaID = CInt(GVSta.GetFocusedRowCellValue(colRMS_ID)), .myZagID = CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID)), .myKonto = CType(GVZag.GetFocusedRowCellValue(colRMZ_SKLADISTE), Int16), .myDok = CType(GVZag.GetFocusedRowCellValue(colRMZ_DOK), String), .myDatDok = CDate(GVZag.GetFocusedRowCellValue(colRMZ_DATDOK)), .myVD = _vrstaDokumenta}
                     myForm.Show()
                 End If
             Case 6
                 ' Kalkulacija nabavne vrijednosti iz databaze u serijski broj - po FIFO principu
-                If gOnlineOffLine = 1 Then
+                If gOnlineOffLine = OnlineOffLine.OnLine Then
                     SetHourGlass(True)
                     Dim myForm As New EvidencijaSerBrForm With {.MdiParent = Me.MdiParent, .myTIP = 2, .myStaID = CInt(GVSta.GetFocusedRowCellValue(colRMS_ID)), .myZagID = CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID)), .myKonto = CType(GVZag.GetFocusedRowCellValue(colRMZ_SKLADISTE), Int16), .myDok = CType(GVZag.GetFocusedRowCellValue(colRMZ_DOK), String), .myDatDok = CDate(GVZag.GetFocusedRowCellValue(colRMZ_DATDOK)), .myVD = _vrstaDokumenta}
                     myForm.Show()
                 End If
             Case 7
                 ' Kalkulacija nabavne vrijednosti iz databaze u serijski broj - kumulativno (Serijski 4)
-                If gOnlineOffLine = 1 Then
+                If gOnlineOffLine = OnlineOffLine.OnLine Then
                     SetHourGlass(True)
                     Dim myForm As New EvidencijaSerBrForm With {.MdiParent = Me.MdiParent, .myTIP = 3, .myStaID = -1, .myZagID = CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID)), .myKonto = CType(GVZag.GetFocusedRowCellValue(colRMZ_SKLADISTE), Int16), .myDok = CType(GVZag.GetFocusedRowCellValue(colRMZ_DOK), String), .myDatDok = CDate(GVZag.GetFocusedRowCellValue(colRMZ_DATDOK)), .myVD = _vrstaDokumenta}
                     myForm.Show()
                 End If
             Case 8
                 ' Kalkulacija stanja sa serijskim brojevima
-                If gOnlineOffLine = 1 Then
+                If gOnlineOffLine = OnlineOffLine.OnLine Then
                     SetHourGlass(True)
                     Dim myForm As New EvidencijaSerBrForm With {.MdiParent = Me.MdiParent, .myTIP = 3, .myStaID = CInt(GVSta.GetFocusedRowCellValue(colRMS_ID)), .myZagID = CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID)), .myKonto = CType(GVZag.GetFocusedRowCellValue(colRMZ_SKLADISTE), Int16), .myDok = CType(GVZag.GetFocusedRowCellValue(colRMZ_DOK), String), .myDatDok = CDate(GVZag.GetFocusedRowCellValue(colRMZ_DATDOK)), .myVD = _vrstaDokumenta}
                     myForm.Show()
@@ -87,7 +87,7 @@ Partial Public Class OstaliForm
         ' Negative handles cover group rows, the filter row and "no row", so only a real document
         ' can be copied.
         If GVZag.FocusedRowHandle < 0 Then Exit Sub
-        If gOnlineOffLine = 0 Then Exit Sub
+        If gOnlineOffLine = OnlineOffLine.OffLine Then Exit Sub
         ' prvo treba snimiti prazno zaglavlje sa novim brojem, onda se na to snimi stavka sa više količina....
         Dim myGreska As String = String.Empty
         Dim staId As Int32 = 0 ' ovo je PRIMARY KEY iz stavke koju cemo kopirati
@@ -160,7 +160,7 @@ Partial Public Class OstaliForm
     End Sub
 
     Private Sub Knjizi()
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             WarningMessage(LR(2746))
             Exit Sub
         End If
@@ -169,7 +169,7 @@ Partial Public Class OstaliForm
         ' Posting only goes ahead when the button itself is enabled, whatever triggered this
         ' method.
         If Not btnKnjizi.Enabled Then Exit Sub
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             ' When the check returns 1, the whole application is terminated, not just this action.
             If MoguLiDodatiRekord() = 1 Then
                 WarningMessage(LR(1010) & vbNewLine & LR(1011) & vbNewLine & vbNewLine & LR(735))
@@ -323,7 +323,7 @@ Partial Public Class OstaliForm
 
     Private Sub btnImportExcel_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnImportExcel.ItemClick
         ' Import Excel 
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             If GVZag.FocusedRowHandle = Integer.MinValue Or GVZag.FocusedRowHandle = GridControl.AutoFilterRowHandle Then Exit Sub
             ' The convention text is shown to the user and describes the expected columns. Column
             ' D is optional.

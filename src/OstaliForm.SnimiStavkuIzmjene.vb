@@ -14,7 +14,7 @@ Partial Public Class OstaliForm
         ' In online mode a line needs a real header id. A negative zagId is re-read from the
         ' focused header row, and if that is still negative the line is refused rather than saved
         ' against a header without an id.
-        If gOnlineOffLine = 1 And zagId < 0 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine And zagId < 0 Then
             zagId = GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colRMZ_ID)
             If zagId < 0 Then
                 ModPomocneFunkcije.WarningMessage(ModPomocneFunkcije.LR(2843, -1))
@@ -133,7 +133,7 @@ Partial Public Class OstaliForm
                 .F10_RMS_MARZAPOS = 0
             End With
 
-            If gOnlineOffLine = 1 Then
+            If gOnlineOffLine = OnlineOffLine.OnLine Then
                 Dim classSnimi As classRMSnimiStaAsync = New classRMSnimiStaAsync(Me, isNew, String.Empty, clSta, Me.Name)
                 classSnimi.iTip = 0
                 classSnimi.pomocniDS = Nothing

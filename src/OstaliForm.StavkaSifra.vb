@@ -289,7 +289,7 @@ Partial Public Class OstaliForm
                     ShowYesNo(LR(1502, -1), LR(1503, -1), LR(21, -1), False)
                     ' gYesNo is set by ShowYesNo, and 0 means No. The code is then cleared and
                     ' validation cancelled, so focus stays in the field.
-                    If gYesNo = 0 Then
+                    If gYesNo = ENUM_YES_NO.NO Then
                         tePosiljalac.EditValue = String.Empty
                         lblNaziv.Text = String.Empty
                         e.Cancel = True
@@ -374,7 +374,7 @@ Partial Public Class OstaliForm
         ' neither is a document row.
         If GVZag.FocusedRowHandle = Integer.MinValue Or GVZag.FocusedRowHandle = -2147483646 Then Exit Sub
 
-        If gOnlineOffLine = 0 Then OpcijaNijeDostupnaUOffLine() : Exit Sub
+        If gOnlineOffLine = OnlineOffLine.OffLine Then OpcijaNijeDostupnaUOffLine() : Exit Sub
 
         Dim X As Integer = 0
         Dim sIDs As String = ""
@@ -397,7 +397,7 @@ Partial Public Class OstaliForm
             Exit Sub
         End If
 
-        If gYesNo = 0 Then Exit Sub
+        If gYesNo = ENUM_YES_NO.NO Then Exit Sub
 
         odgovor = False
         ' Builds the ID list for Delete, for example "12,15,20".
