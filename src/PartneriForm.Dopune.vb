@@ -270,7 +270,7 @@ Partial Public Class PartneriForm
         Dim sifra As String = FokusiranaSifra()
         If Not btnBrisi.Enabled OrElse sifra = "" Then Exit Sub
         ShowYesNo(LR(2362, -1) & " " & sifra & " - " & NullToPrazno(classPartneri.GetPartnerNaziv(sifra)), "", LR(21, -1), False)
-        If gYesNo <> 1 Then Exit Sub
+        If gYesNo <> ENUM_YES_NO.YES Then Exit Sub
         Dim odgovor As String
         Dim ws As New CloudSifrarnici.CloudSifrarniciClient
         ws.ClientCredentials.UserName.UserName = gAutoLoginKorisnik

@@ -79,7 +79,7 @@ Partial Public Class PartneriForm
 
                 ShowYesNo(LR(955, -1), "", "lorneTra EDI", False)
 
-                If gYesNo = 0 Then Exit Sub
+                If gYesNo = ENUM_YES_NO.NO Then Exit Sub
 
                 Dim myPartneriFile As String
                 Dim myResult As String = String.Empty

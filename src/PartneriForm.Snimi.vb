@@ -94,7 +94,7 @@ Partial Public Class PartneriForm
             Exit Sub
         ElseIf Not isNew AndAlso txtJIB.Text <> "" AndAlso classPartneri.ProvjeriDupliJIB(txtJIB.Text, txtSifra.Text) Then
             ShowYesNo(LR(173, -1) + " - JIB", LR(2154, -1), LR(21, -1), False)
-            If gYesNo = 0 Then Exit Sub
+            If gYesNo = ENUM_YES_NO.NO Then Exit Sub
         End If
 
         ' An empty field becomes 0, so P_BROJISPORUKA below always gets a number.
@@ -424,7 +424,7 @@ Partial Public Class PartneriForm
 
         ' The register commands are enabled only in online mode (1) and only for a partner with a
         ' register PLU above 0.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             If IDPartnerKase > 0 Then
                 cmd_New.Enabled = True
                 cmd_View.Enabled = True
