@@ -88,7 +88,7 @@ Partial Public Class PlateStatistikaForm
             Exit Sub
         End If
         ShowYesNo("Da li želite obrisati odabranu definiciju izvještaja?", "", "lorneTra EDI", False)
-        If gYesNo = 0 Then Exit Sub
+        If gYesNo = ENUM_YES_NO.NO Then Exit Sub
         If Pozovi(Prijavi(New CloudCommonClient, "CloudCommon"), Function(cs) cs.Statistika_BrisiDefiniciju(gFirmaGUID, CInt(lookup.EditValue)), "PlateStatistikaForm-BrisiDefiniciju") Then
             OKMessage("Obrisano!")
             ' The deleted definition leaves the list.
