@@ -42,7 +42,7 @@ Partial Module modPomocneFunkcije
         Next
 
         Dim nit As Threading.Thread = Nothing
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim cg As New classRMZag With {.ClientForm = forma, .P09_RMZ_VD = VD, .CallClientCallback = callback}
             nit = PokreniUPozadini(AddressOf cg.PopulateCBOGodina, "Godine")
         End If
