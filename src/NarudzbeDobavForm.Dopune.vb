@@ -202,7 +202,7 @@ Partial Public Class NarudzbeDobavForm
 
     ''' <summary>The right to delete (at least 2) and the user's yes to deleting what opis names.</summary>
     Private Function PotvrdiBrisanje(ByVal opis As String) As Boolean
-        If trenutnoPravo < 2 Then
+        If trenutnoPravo < PravaKorisnika.Novi Then
             WarningMessage(LR(2181, -1))
             Return False
         End If

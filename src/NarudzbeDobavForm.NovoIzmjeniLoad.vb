@@ -263,7 +263,7 @@ Partial Public Class NarudzbeDobavForm
     Private Sub IzmjeniZaglavlje()
         If btnIzmjeniZaglavlje.Enabled = False Then Exit Sub
         ' Editing a header needs trenutnoPravo of at least 2.
-        If trenutnoPravo < 2 Then
+        If trenutnoPravo < PravaKorisnika.Novi Then
             WarningMessage(LR(2169))
             Exit Sub
         End If
