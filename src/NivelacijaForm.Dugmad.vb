@@ -392,7 +392,7 @@ Partial Public Class NivelacijaForm
 
         ' Creating needs a right of at least 2. Editing (444, 500) accepts only 3 or 5, so other
         ' values of 2 or more can create but not edit.
-        If trenutnoPravo < 2 Then
+        If trenutnoPravo < PravaKorisnika.Novi Then
             WarningMessage(LR(2179, -1))
             Exit Sub
         End If
@@ -436,8 +436,8 @@ Partial Public Class NivelacijaForm
     End Sub
     Private Sub IzmjeniZaglavlje()
         If btnIzmjeniZaglavlje.Enabled = False Then Exit Sub
-        If trenutnoPravo <> 3 Then
-            If trenutnoPravo <> 5 Then
+        If trenutnoPravo <> PravaKorisnika.Novi_Izmjena Then
+            If trenutnoPravo <> PravaKorisnika.Novi_Izmjena_Brisanje Then
                 WarningMessage(LR(2169, -1))
                 Exit Sub
             End If
@@ -462,7 +462,7 @@ Partial Public Class NivelacijaForm
     End Sub
     Private Sub NovaStavka(ByVal pritisnutoJeDugme As Boolean)
         If pritisnutoJeDugme AndAlso btnNovaStavka.Enabled = False Then Exit Sub
-        If trenutnoPravo < 2 Then
+        If trenutnoPravo < PravaKorisnika.Novi Then
             WarningMessage(LR(2180, -1))
             Exit Sub
         End If
@@ -498,8 +498,8 @@ Partial Public Class NivelacijaForm
     Private Sub IzmjeniStavku(ByVal pritisnutoJeDugme As Boolean)
         If pritisnutoJeDugme AndAlso btnIzmjeniStavku.Enabled = False Then Exit Sub
 
-        If trenutnoPravo <> 3 Then
-            If trenutnoPravo <> 5 Then
+        If trenutnoPravo <> PravaKorisnika.Novi_Izmjena Then
+            If trenutnoPravo <> PravaKorisnika.Novi_Izmjena_Brisanje Then
                 Call WarningMessage(LR(2180, -1))
                 Exit Sub
             End If

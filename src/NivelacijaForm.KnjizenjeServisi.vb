@@ -123,7 +123,7 @@ Partial Public Class NivelacijaForm
         Select Case iNacin
             Case 0
                 ' Copying requires a rights level of at least 2.
-                If trenutnoPravo < 2 Then
+                If trenutnoPravo < PravaKorisnika.Novi Then
                     WarningMessage(LR(2179, -1))
                     Exit Sub
                 End If

@@ -205,7 +205,7 @@ Partial Public Class NivelacijaForm
 
     Private Sub BrisiZaglavlje()
         If myPRIKAZ = 1 Then Exit Sub
-        If trenutnoPravo < 4 Then
+        If trenutnoPravo < PravaKorisnika.Novi_Brisanje Then
             WarningMessage(LR(2181, -1))
             Exit Sub
         End If
@@ -281,7 +281,7 @@ Partial Public Class NivelacijaForm
     Private Sub BrisiStavku()
 
         If myPRIKAZ = 1 Then Exit Sub
-        If trenutnoPravo < 4 Then
+        If trenutnoPravo < PravaKorisnika.Novi_Brisanje Then
             WarningMessage(LR(2181, -1))
             Exit Sub
         End If

@@ -192,7 +192,7 @@ Partial Public Class NivelacijaForm
         End If
         Dim APravo As Short = GetUser.UserRights(gFirmaGUID).Nivelacije
         trenutnoPravo = APravo
-        If nPravo < 2 AndAlso APravo > nPravo Then trenutnoPravo = nPravo
+        If nPravo < PravaKorisnika.Novi AndAlso APravo > nPravo Then trenutnoPravo = nPravo
     End Sub
     Private Sub cboGodina_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboGodina.EditValueChanged
         ' The guard stops reloading the grids from re-entering this handler.

@@ -155,7 +155,7 @@ Partial Public Class NivelacijaForm
 
     Private Function SnimiStavku() As Boolean
         ' Saving an item needs a permission level of at least 2.
-        If trenutnoPravo < 2 Then
+        If trenutnoPravo < PravaKorisnika.Novi Then
             If isNew Then
                 WarningMessage(LR(2180))
             Else
