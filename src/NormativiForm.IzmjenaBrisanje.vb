@@ -25,7 +25,7 @@ Partial Public Class NormativiForm
 
         ' Editing needs right level 3 or 5. Deleting needs 4 or more, so level 4 can delete but
         ' not edit.
-        If trenutnoPravo = 3 Or trenutnoPravo = 5 Then
+        If trenutnoPravo = PravaKorisnika.Novi_Izmjena Or trenutnoPravo = PravaKorisnika.Novi_Izmjena_Brisanje Then
             ' OK
         Else
             WarningMessage(LR(2169, -1)) ' Nemate dovoljno prava! 
@@ -65,7 +65,7 @@ Partial Public Class NormativiForm
             End If
         End If
 
-        If trenutnoPravo = 3 Or trenutnoPravo = 5 Then
+        If trenutnoPravo = PravaKorisnika.Novi_Izmjena Or trenutnoPravo = PravaKorisnika.Novi_Izmjena_Brisanje Then
             ' OK
         Else
             WarningMessage(LR(2180, -1)) ' Nemate dovoljno prava! 
@@ -193,7 +193,7 @@ Partial Public Class NormativiForm
 #Region "Delete"
     Private Sub BrisiZaglavlje()
 
-        If trenutnoPravo < 4 Then
+        If trenutnoPravo < PravaKorisnika.Novi_Brisanje Then
             WarningMessage(LR(2181, -1)) ' Nemate dovoljno prava! 
             Exit Sub
         End If
@@ -262,7 +262,7 @@ Partial Public Class NormativiForm
     End Sub
     Private Sub BrisiStavku()
 
-        If trenutnoPravo < 4 Then
+        If trenutnoPravo < PravaKorisnika.Novi_Brisanje Then
             WarningMessage(LR(2181, -1)) ' Nemate dovoljno prava! 
             Exit Sub
         End If
