@@ -280,7 +280,7 @@ Partial Public Class OstaliForm
 
     Private Function SnimiZaglavlje() As Boolean
         ' Saving needs a right of at least 2. The message differs for new and existing documents.
-        If trenutnoPravo < 2 Then
+        If trenutnoPravo < PravaKorisnika.Novi Then
             If isNew Then
                 WarningMessage(LR(2179))
             Else

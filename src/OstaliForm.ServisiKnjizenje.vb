@@ -302,7 +302,7 @@ Partial Public Class OstaliForm
         ' The warehouse right only lowers the global right when it is below 2. For example, global
         ' 3 with warehouse 1 gives 1, while global 3 with warehouse 2 stays 3. A warehouse missing
         ' from the tree counts as 0.
-        If mojePravo < 2 AndAlso trenutnoPravo > mojePravo Then trenutnoPravo = mojePravo
+        If mojePravo < PravaKorisnika.Novi AndAlso trenutnoPravo > mojePravo Then trenutnoPravo = mojePravo
     End Sub
 
 #End Region

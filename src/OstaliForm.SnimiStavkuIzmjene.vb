@@ -3,7 +3,7 @@ Partial Public Class OstaliForm
 
     Private Function SnimiStavku() As Boolean
         ' Lines cannot be saved with a right below 2, whether they are new or edited.
-        If trenutnoPravo < 2 Then
+        If trenutnoPravo < PravaKorisnika.Novi Then
             If isNew Then
                 ModPomocneFunkcije.WarningMessage(ModPomocneFunkcije.LR(2180, -1))
             Else
@@ -298,7 +298,7 @@ Partial Public Class OstaliForm
 
     Private Sub NovoZagljavlje()
         If Not btnNovoZaglavlje.Enabled Then Exit Sub
-        If trenutnoPravo < 2 Then
+        If trenutnoPravo < PravaKorisnika.Novi Then
             ModPomocneFunkcije.WarningMessage(ModPomocneFunkcije.LR(2179, -1))
             Exit Sub
         End If
@@ -331,7 +331,7 @@ Partial Public Class OstaliForm
     ''' </summary>
     Private Sub NovaStavka(ByVal pritisnutoJeDugme As Boolean)
         If pritisnutoJeDugme AndAlso Not btnNovaStavka.Enabled Then Exit Sub
-        If trenutnoPravo < 2 Then
+        If trenutnoPravo < PravaKorisnika.Novi Then
             ModPomocneFunkcije.WarningMessage(ModPomocneFunkcije.LR(2180, -1))
             Exit Sub
         End If
@@ -365,7 +365,7 @@ Partial Public Class OstaliForm
         If Not btnIzmjeniZaglavlje.Enabled Then Exit Sub
         ' Only rights 3 and 5 may edit. Right 2 or 4 can add headers and lines but not change
         ' them.
-        If Not (trenutnoPravo = 3 Or trenutnoPravo = 5) Then
+        If Not (trenutnoPravo = PravaKorisnika.Novi_Izmjena Or trenutnoPravo = PravaKorisnika.Novi_Izmjena_Brisanje) Then
             ModPomocneFunkcije.WarningMessage(ModPomocneFunkcije.LR(2169, -1))
             Exit Sub
         End If
@@ -387,7 +387,7 @@ Partial Public Class OstaliForm
 
     Private Sub IzmjeniStavku(ByVal pritisnutoJeDugme As Boolean)
         If pritisnutoJeDugme AndAlso Not btnIzmjeniStavku.Enabled Then Exit Sub
-        If Not (trenutnoPravo = 3 Or trenutnoPravo = 5) Then
+        If Not (trenutnoPravo = PravaKorisnika.Novi_Izmjena Or trenutnoPravo = PravaKorisnika.Novi_Izmjena_Brisanje) Then
             ModPomocneFunkcije.WarningMessage(ModPomocneFunkcije.LR(2180, -1))
             Exit Sub
         End If

@@ -369,7 +369,7 @@ Partial Public Class OstaliForm
 
     Private Sub BrisiZaglavlje()
         If myPRIKAZ = 1 Then Exit Sub
-        If trenutnoPravo < 4 Then WarningMessage(LR(2181, -1)) : Exit Sub
+        If trenutnoPravo < PravaKorisnika.Novi_Brisanje Then WarningMessage(LR(2181, -1)) : Exit Sub
         ' Integer.MinValue is the invalid row handle. The other value is also a special handle, so
         ' neither is a document row.
         If GVZag.FocusedRowHandle = Integer.MinValue Or GVZag.FocusedRowHandle = -2147483646 Then Exit Sub
