@@ -25,9 +25,9 @@ Partial Public Class POSForm
 
         Dim lcf As Integer
 
-        Dim c1ukss As Decimal = 0
-        Dim c2ukss As Decimal = 0
-        Dim c3ukss As Decimal = 0
+        Dim zbirSaPDV As Decimal = 0
+        Dim zbirPDV As Decimal = 0
+        Dim zbirBezPDV As Decimal = 0
 
         Dim dukupnoSaPorezom As Decimal
 
@@ -127,20 +127,20 @@ Partial Public Class POSForm
             sFiskalniString.Append(Space(n) & modPomocneFunkcije.FMDec(CDec(dtStavkeFiskalni.Rows(lcf).Item("RMS_IZLAZMPV")), 2) & vbCrLf)
 
             ' The totals add the same FMDec(...,2) values that are printed per line, so the footer
-            ' agrees with the printed lines. c1 holds the amount with VAT, c2 the VAT and c3 the
-            ' amount without VAT.
-            c1ukss = c1ukss + modPomocneFunkcije.FMDec(CDec(dtStavkeFiskalni.Rows(lcf).Item("RMS_IZLAZMPV")), 2)
-            c2ukss = c2ukss + modPomocneFunkcije.FMDec(CDec(dtStavkeFiskalni.Rows(lcf).Item("RMS_IZLAZPOREZV")), 2)
-            c3ukss = c3ukss + modPomocneFunkcije.FMDec(CDec(dtStavkeFiskalni.Rows(lcf).Item("RMS_IZLAZVPV")), 2)
+            ' agrees with the printed lines. zbirSaPDV holds the amount with VAT, zbirPDV the VAT and
+            ' zbirBezPDV the amount without VAT.
+            zbirSaPDV = zbirSaPDV + modPomocneFunkcije.FMDec(CDec(dtStavkeFiskalni.Rows(lcf).Item("RMS_IZLAZMPV")), 2)
+            zbirPDV = zbirPDV + modPomocneFunkcije.FMDec(CDec(dtStavkeFiskalni.Rows(lcf).Item("RMS_IZLAZPOREZV")), 2)
+            zbirBezPDV = zbirBezPDV + modPomocneFunkcije.FMDec(CDec(dtStavkeFiskalni.Rows(lcf).Item("RMS_IZLAZVPV")), 2)
 
         Next
 
         sFiskalniString.Append("-"c, prniBrojKaraktera)
         sFiskalniString.Append(Environment.NewLine)
 
-        dukupnoBezPorez = c3ukss
-        dukupnoSaPorezom = c1ukss
-        dukupanPorez = c2ukss
+        dukupnoBezPorez = zbirBezPDV
+        dukupnoSaPorezom = zbirSaPDV
+        dukupanPorez = zbirPDV
 
         sFiskalniString.Append("Ukupno bez PDV:")
         ' 15, 4 and 14 are the lengths of "Ukupno bez PDV:", "PDV:" and "Ukupno sa PDV:", so each
