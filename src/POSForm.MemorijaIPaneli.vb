@@ -316,15 +316,15 @@ Partial Public Class POSForm
                 ' This wait blocks the calling thread for the whole time: 6 seconds for NSC and
                 ' CONFIG printers, 2 seconds for all others. On the UI thread the form does not
                 ' repaint during the wait.
-                Dim dindinonsc As DateTime = DateAdd(DateInterval.Second, 6, DateTime.Now) 'wait for 6 sec ... ovo za neke drugaciji sustav razmjena         
+                Dim krajCekanja As DateTime = DateAdd(DateInterval.Second, 6, DateTime.Now) 'wait for 6 sec ... ovo za neke drugaciji sustav razmjena         
                 Do
                     Thread.Sleep(1)
-                Loop Until DateTime.Now > dindinonsc
+                Loop Until DateTime.Now > krajCekanja
             Else
-                Dim dindinonsc As DateTime = DateAdd(DateInterval.Second, 2, DateTime.Now) 'wait for 2 sec ... ovo za neke drugaciji sustav razmjena         
+                Dim krajCekanja As DateTime = DateAdd(DateInterval.Second, 2, DateTime.Now) 'wait for 2 sec ... ovo za neke drugaciji sustav razmjena         
                 Do
                     Thread.Sleep(1)
-                Loop Until DateTime.Now > dindinonsc
+                Loop Until DateTime.Now > krajCekanja
             End If
 
             Dim dsPOSKasa As DataSet = New DataSet("Racuni")
