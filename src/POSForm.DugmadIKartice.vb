@@ -579,7 +579,7 @@ Partial Public Class POSForm
 
     End Sub
 
-    Private Sub ParametriProcCallBack(ByVal TekstNijeSkrozBezveze As String)
+    Private Sub ParametriProcCallBack(ByVal povratniTekst As String)
         PostaviPanelUnosa()
 
         ClearSta(True)
@@ -596,7 +596,7 @@ Partial Public Class POSForm
             OnemoguciRad()
         End If
 
-        If TekstNijeSkrozBezveze = "PromjenaSQL" Then
+        If povratniTekst = "PromjenaSQL" Then
             'opet smo zatvorili tablice, pa moramo sve na startu da zatvorimo
             Me.Close()
         End If
