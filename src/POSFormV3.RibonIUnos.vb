@@ -172,7 +172,7 @@ Partial Public Class POSFormV3
         End If
     End Sub
 
-    Private Sub ParametriProcCallBack(TekstNijeSkrozBezveze As String)
+    Private Sub ParametriProcCallBack(povratniTekst As String)
         'From the POSFormUpitna!
     End Sub
     Private Sub barbtnPrint_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles barbtnPrint.ItemClick
@@ -264,34 +264,34 @@ Partial Public Class POSFormV3
 #Region "Funkcije"
     Private Sub ArtikalInfoProc(ZaSifru As String)
         SetHourGlass(True)
-        Dim msisArtInfoOpen As New RMArtikalInfoForm()
+        Dim frmArtikalInfo As New RMArtikalInfoForm()
 
         ' An empty code opens article info as a modeless browser with no callback.
         If String.IsNullOrEmpty(ZaSifru) Then
-            msisArtInfoOpen.VrstaPoziva = modConstants.VrstaPozivaEnum.BezOznake
-            msisArtInfoOpen.prosljedjenaSifra = ZaSifru
+            frmArtikalInfo.VrstaPoziva = modConstants.VrstaPozivaEnum.BezOznake
+            frmArtikalInfo.prosljedjenaSifra = ZaSifru
             If Me.MdiParent IsNot Nothing Then
-                msisArtInfoOpen.MdiParent = Me.MdiParent
-                msisArtInfoOpen.Show()
+                frmArtikalInfo.MdiParent = Me.MdiParent
+                frmArtikalInfo.Show()
             Else
-                msisArtInfoOpen.Show(Me)
+                frmArtikalInfo.Show(Me)
             End If
         Else
-            msisArtInfoOpen.VrstaPoziva = modConstants.VrstaPozivaEnum.Sifra
-            msisArtInfoOpen.prosljedjenaSifra = ZaSifru
-            msisArtInfoOpen.SetArtikalPuniCallBack = New SetArtikalPuniDelegat(AddressOf ArtikalPuniCallBack)
+            frmArtikalInfo.VrstaPoziva = modConstants.VrstaPozivaEnum.Sifra
+            frmArtikalInfo.prosljedjenaSifra = ZaSifru
+            frmArtikalInfo.SetArtikalPuniCallBack = New SetArtikalPuniDelegat(AddressOf ArtikalPuniCallBack)
 
             ' Modal lookup for a given code: ArtikalPuniCallBack fills the code field. Any result
             ' other than OK clears the code and its label.
-            Dim res As DialogResult = msisArtInfoOpen.ShowDialog()
+            Dim res As DialogResult = frmArtikalInfo.ShowDialog()
             If res <> Windows.Forms.DialogResult.OK Then
                 Me.txtSifra.Text = String.Empty
                 Me.lbnSifra.Text = String.Empty
             End If
             ' A form shown with ShowDialog is only hidden when closed, so it has to be disposed
             ' here.
-            msisArtInfoOpen.Close()
-            msisArtInfoOpen.Dispose()
+            frmArtikalInfo.Close()
+            frmArtikalInfo.Dispose()
 
         End If
 
