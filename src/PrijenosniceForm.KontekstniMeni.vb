@@ -147,11 +147,11 @@ Partial Public Class PrijenosniceForm
             Exit Sub
         End If
 
-        Dim clemses As String()
+        Dim dijeloviDocID As String()
         ' Browse returns several "|"-separated parts. Only the first is stored, and its extension
         ' picks the icon flag.
-        clemses = DocID.Split("|")
-        Dim doctype As String = System.IO.Path.GetExtension(clemses(0).ToString)
+        dijeloviDocID = DocID.Split("|")
+        Dim doctype As String = System.IO.Path.GetExtension(dijeloviDocID(0).ToString)
         ' Flag codes are 6 Word, 2 Excel, 4 PDF, 3 image, 7 archive, 5 other, and 0 none (set on
         ' delete). UploadIztempCallback uses the same mapping, so change both together.
         Select Case LCase(doctype)
@@ -170,7 +170,7 @@ Partial Public Class PrijenosniceForm
             Case Else
                 myView.SetFocusedRowCellValue(colDOCFLAG, 5) 'other
         End Select
-        myView.SetFocusedRowCellValue(colRMZ_DDC, clemses(0).ToString)
+        myView.SetFocusedRowCellValue(colRMZ_DDC, dijeloviDocID(0).ToString)
 
     End Sub
 
