@@ -75,39 +75,39 @@ Partial Public Class PrijenosniceForm
 
     Private Function SnimiZaglavlje() As Boolean
         Dim IspravanPodatak As Boolean = True
-        Dim PoruraZbogKojePoruke As String = ""
+        Dim porukaUpozorenja As String = ""
         Dim lokacijaNaFormi As Control = Nothing
         Dim OBR_JED As String
         Dim OBR_JED_NAZIV As String
         Dim OBR_JED_CIJENA As String
 
         If txtBroj.Text = "" Then
-            PoruraZbogKojePoruke = LR(176) & vbCrLf
-            PoruraZbogKojePoruke += " - " & lblBroj.Text & vbCrLf
+            porukaUpozorenja = LR(176) & vbCrLf
+            porukaUpozorenja += " - " & lblBroj.Text & vbCrLf
             lokacijaNaFormi = txtBroj
         End If
         If deDatum.Text = "" Then
             ' The LR(176) header is written only once. Focus goes to the first missing field.
-            If PoruraZbogKojePoruke = "" Then
-                PoruraZbogKojePoruke = LR(176) & vbCrLf
+            If porukaUpozorenja = "" Then
+                porukaUpozorenja = LR(176) & vbCrLf
                 lokacijaNaFormi = deDatum
             End If
-            PoruraZbogKojePoruke += " - " & lblDatum.Text & vbCrLf
+            porukaUpozorenja += " - " & lblDatum.Text & vbCrLf
         End If
         If cboKonto2.EditValue Is Nothing Then
-            If PoruraZbogKojePoruke = "" Then
-                PoruraZbogKojePoruke = LR(176) & vbCrLf
+            If porukaUpozorenja = "" Then
+                porukaUpozorenja = LR(176) & vbCrLf
                 lokacijaNaFormi = cboKonto2
             End If
-            PoruraZbogKojePoruke += " - " & lblKonto2.Text & vbCrLf
+            porukaUpozorenja += " - " & lblKonto2.Text & vbCrLf
         End If
         ' A source warehouse below 1 replaces the whole message instead of adding a line to it.
         ' The focus target is not changed.
         If _Konto < 1 Then
-            PoruraZbogKojePoruke = LR(3174)
+            porukaUpozorenja = LR(3174)
         End If
-        If PoruraZbogKojePoruke <> "" Then
-            Call WarningMessage(PoruraZbogKojePoruke & vbCrLf & LR(352))
+        If porukaUpozorenja <> "" Then
+            Call WarningMessage(porukaUpozorenja & vbCrLf & LR(352))
             lokacijaNaFormi?.Focus()
             Return False
         End If
@@ -140,7 +140,7 @@ Partial Public Class PrijenosniceForm
 
         Cursor.Current = Cursors.WaitCursor
         'ovo se dijelom odnosi na offline kod kada se vadi los ID i maticni
-        PoruraZbogKojePoruke = String.Empty
+        porukaUpozorenja = String.Empty
         With clZag
             .P01_RMZ_ID = zagid
             .P02_RMZ_SKLADISTE = _Konto
@@ -273,20 +273,20 @@ Partial Public Class PrijenosniceForm
         End If
 
         Dim IspravanPodatak As Boolean = True
-        Dim PoruraZbogKojePoruke As String = ""
+        Dim porukaUpozorenja As String = ""
         Dim lokacijaNaFormi As Control = Nothing
 
         If txtSifra.Text = "" Then
-            PoruraZbogKojePoruke = LR(176) & vbCrLf
-            PoruraZbogKojePoruke += " - " & lblSifra.Text & vbCrLf
+            porukaUpozorenja = LR(176) & vbCrLf
+            porukaUpozorenja += " - " & lblSifra.Text & vbCrLf
             lokacijaNaFormi = txtSifra
         End If
         If ceKolicina.EditValue = 0 Then
-            If PoruraZbogKojePoruke = "" Then
-                PoruraZbogKojePoruke = LR(176) & vbCrLf
+            If porukaUpozorenja = "" Then
+                porukaUpozorenja = LR(176) & vbCrLf
                 lokacijaNaFormi = ceKolicina
             End If
-            PoruraZbogKojePoruke += " - " & lblKolicina.Text & vbCrLf
+            porukaUpozorenja += " - " & lblKolicina.Text & vbCrLf
         End If
         ' Articles of kind "347" skip the price check. For every other article, all four prices
         ' (cost and wholesale on both sides) must be above zero.
@@ -298,13 +298,13 @@ Partial Public Class PrijenosniceForm
         ' earlier fields were also missing.
         If String.IsNullOrWhiteSpace(classCjenovnik.GetArtikalNameShort(txtSifra.Text, _Konto, True)) Then
             lbnSifra.Text = String.Empty
-            PoruraZbogKojePoruke += LR(177) & vbCrLf
-            PoruraZbogKojePoruke += " - " & lblSifra.Text & vbCrLf
+            porukaUpozorenja += LR(177) & vbCrLf
+            porukaUpozorenja += " - " & lblSifra.Text & vbCrLf
             lokacijaNaFormi = txtSifra
         End If
 
-        If PoruraZbogKojePoruke <> "" Then
-            WarningMessage(PoruraZbogKojePoruke & vbCrLf & LR(352))
+        If porukaUpozorenja <> "" Then
+            WarningMessage(porukaUpozorenja & vbCrLf & LR(352))
             lokacijaNaFormi.Focus()
             Return False
         End If
@@ -393,13 +393,13 @@ Partial Public Class PrijenosniceForm
         ' Each transfer line is saved as two rows. clSta is the outgoing row of this document,
         ' with IZLAZ as the quantity and the price set 1. This row is the incoming row of the
         ' linked document under otacZagID, with ULAZ as the quantity and the price set 2.
-        Dim isjestoTable As New DataTable("Stavka2")
-        Dim isjestoRow As DataRow
+        Dim ulazniTable As New DataTable("Stavka2")
+        Dim ulazniRow As DataRow
 
-        isjestoTable = classRMOffLine.cachoRM.Tables("tblRMSta").Clone
-        isjestoRow = isjestoTable.NewRow()
+        ulazniTable = classRMOffLine.cachoRM.Tables("tblRMSta").Clone
+        ulazniRow = ulazniTable.NewRow()
 
-        With isjestoRow
+        With ulazniRow
             .Item("RMS_ID") = otacStaID
             .Item("RMZ_ID") = otacZagID
             .Item("RMS_SIFRA") = txtSifra.Text
@@ -455,16 +455,16 @@ Partial Public Class PrijenosniceForm
             .Item("RMS_DATUM_VRIJEME") = Now
         End With
 
-        isjestoTable.Rows.Add(isjestoRow)
-        Dim isjestoDS As New DataSet("Pomocni")
-        isjestoDS.Tables.Add(isjestoTable)
+        ulazniTable.Rows.Add(ulazniRow)
+        Dim ulazniDS As New DataSet("Pomocni")
+        ulazniDS.Tables.Add(ulazniTable)
 
-        ' The incoming row in isjestoDS goes only to the online save. Offline, only clSta goes
+        ' The incoming row in ulazniDS goes only to the online save. Offline, only clSta goes
         ' into the cache table.
         If gOnlineOffLine = 1 Then
             Dim myAsync As New classRMSnimiStaAsync(Me, isNew, "", clSta, Me.Name)
             myAsync.iTip = 5
-            myAsync.pomocniDS = isjestoDS
+            myAsync.pomocniDS = ulazniDS
             myAsync.oldID = staid 'bitno kod update-a
             SnimiStaThread = New System.Threading.Thread(AddressOf myAsync.SnimiSta)
             SnimiStaThread.Name = "SnimiRMSta"
