@@ -43,18 +43,18 @@ Partial Public Class RMFaktura
             Dim Pass As String = String.Empty
             ' Pass is placed before the encrypted sort clause, and the combined string is sent as
             ' the sort argument.
-            Dim ExcShtingNumber As String = modPomocneFunkcije.EncryptString(ParSortBy, Pass)
-            ExcShtingNumber = Pass & ExcShtingNumber
+            Dim strSortByEncrypted As String = modPomocneFunkcije.EncryptString(ParSortBy, Pass)
+            strSortByEncrypted = Pass & strSortByEncrypted
             Try
                 ' The supplier-return check comes first, so such a document always uses
                 ' PrintFaktura_Kalk whatever isFU is.
                 If PodVD = "PovratDobavljacu" Then
-                    DS = FRM.PrintFaktura_Kalk(modConstants.gFirmaGUID, FazID, ExcShtingNumber)
+                    DS = FRM.PrintFaktura_Kalk(modConstants.gFirmaGUID, FazID, strSortByEncrypted)
                 ElseIf isFU Then
-                    DS = FRM.PrintFaktura_FU(modConstants.gFirmaGUID, FazID, ExcShtingNumber)
+                    DS = FRM.PrintFaktura_FU(modConstants.gFirmaGUID, FazID, strSortByEncrypted)
                 Else
 
-                    DS = FRM.PrintFaktura(modConstants.gFirmaGUID, FazID, ExcShtingNumber)
+                    DS = FRM.PrintFaktura(modConstants.gFirmaGUID, FazID, strSortByEncrypted)
                 End If
                 FRM.Close()
             Catch ex As System.Net.WebException
@@ -646,66 +646,66 @@ Partial Public Class RMFaktura
             ' Images are read from My Documents. A name is the first 10 characters of gFirmaGUID,
             ' then _H or _F, an optional _Konto part and an optional _HQ part, then the company
             ' image extension. The _HQ file is tried first and is zoomed to fit.
-            Dim WatMyD = My.Computer.FileSystem.SpecialDirectories.MyDocuments
-            If Not WatMyD.EndsWith(IO.Path.DirectorySeparatorChar) Then
-                WatMyD &= IO.Path.DirectorySeparatorChar
+            Dim mojiDokumenti = My.Computer.FileSystem.SpecialDirectories.MyDocuments
+            If Not mojiDokumenti.EndsWith(IO.Path.DirectorySeparatorChar) Then
+                mojiDokumenti &= IO.Path.DirectorySeparatorChar
             End If
             Try
                 ' FU documents use the company images. Other documents use per-Konto images only
                 ' when the warehouse has its own header, and also take that warehouse's director.
                 ' Otherwise the plain company images are used, with no _HQ variant.
                 If isFU Then ' ***************************** FU
-                    If File.Exists(WatMyD & gFirmaGUID.Substring(0, 10) & "_H_HQ" & GetFirma.ImageExtenzija) Then
+                    If File.Exists(mojiDokumenti & gFirmaGUID.Substring(0, 10) & "_H_HQ" & GetFirma.ImageExtenzija) Then
                         Me.PBTop.Sizing = DevExpress.XtraPrinting.ImageSizeMode.ZoomImage
-                        MemoryStream = New MemoryStream(File.ReadAllBytes(WatMyD & gFirmaGUID.Substring(0, 10) & "_H_HQ" & GetFirma.ImageExtenzija))
+                        MemoryStream = New MemoryStream(File.ReadAllBytes(mojiDokumenti & gFirmaGUID.Substring(0, 10) & "_H_HQ" & GetFirma.ImageExtenzija))
                         MemoryStream.Position = 0
                     Else
-                        If File.Exists(WatMyD & gFirmaGUID.Substring(0, 10) & "_H" & GetFirma.ImageExtenzija) Then
-                            MemoryStream = New MemoryStream(File.ReadAllBytes(WatMyD & gFirmaGUID.Substring(0, 10) & "_H" & GetFirma.ImageExtenzija))
+                        If File.Exists(mojiDokumenti & gFirmaGUID.Substring(0, 10) & "_H" & GetFirma.ImageExtenzija) Then
+                            MemoryStream = New MemoryStream(File.ReadAllBytes(mojiDokumenti & gFirmaGUID.Substring(0, 10) & "_H" & GetFirma.ImageExtenzija))
                             MemoryStream.Position = 0
                         End If
                     End If
-                    If File.Exists(WatMyD & gFirmaGUID.Substring(0, 10) & "_F_HQ" & GetFirma.ImageExtenzija) Then
+                    If File.Exists(mojiDokumenti & gFirmaGUID.Substring(0, 10) & "_F_HQ" & GetFirma.ImageExtenzija) Then
                         Me.PBBottom.Sizing = DevExpress.XtraPrinting.ImageSizeMode.ZoomImage
-                        MemoryStreamF = New MemoryStream(File.ReadAllBytes(WatMyD & gFirmaGUID.Substring(0, 10) & "_F_HQ" & GetFirma.ImageExtenzija))
+                        MemoryStreamF = New MemoryStream(File.ReadAllBytes(mojiDokumenti & gFirmaGUID.Substring(0, 10) & "_F_HQ" & GetFirma.ImageExtenzija))
                         MemoryStreamF.Position = 0
                     Else
-                        If File.Exists(WatMyD & gFirmaGUID.Substring(0, 10) & "_F" & GetFirma.ImageExtenzija) Then
-                            MemoryStreamF = New MemoryStream(File.ReadAllBytes(WatMyD & gFirmaGUID.Substring(0, 10) & "_F" & GetFirma.ImageExtenzija))
+                        If File.Exists(mojiDokumenti & gFirmaGUID.Substring(0, 10) & "_F" & GetFirma.ImageExtenzija) Then
+                            MemoryStreamF = New MemoryStream(File.ReadAllBytes(mojiDokumenti & gFirmaGUID.Substring(0, 10) & "_F" & GetFirma.ImageExtenzija))
                             MemoryStreamF.Position = 0
                         End If
                     End If
 
                 ElseIf sklad.SKH_InUse Then ' ***************************** RM nije FU  
                     Me.lblOvlastena2.Text = sklad.SKH_Direktor
-                    If File.Exists(WatMyD & gFirmaGUID.Substring(0, 10) & "_H_" & (CStr(Konto) & "_HQ" & GetFirma.ImageExtenzija)) Then
+                    If File.Exists(mojiDokumenti & gFirmaGUID.Substring(0, 10) & "_H_" & (CStr(Konto) & "_HQ" & GetFirma.ImageExtenzija)) Then
                         Me.PBTop.Sizing = DevExpress.XtraPrinting.ImageSizeMode.ZoomImage
-                        MemoryStream = New MemoryStream(File.ReadAllBytes(WatMyD & gFirmaGUID.Substring(0, 10) & "_H_" & (CStr(Konto) & "_HQ" & GetFirma.ImageExtenzija)))
+                        MemoryStream = New MemoryStream(File.ReadAllBytes(mojiDokumenti & gFirmaGUID.Substring(0, 10) & "_H_" & (CStr(Konto) & "_HQ" & GetFirma.ImageExtenzija)))
                         MemoryStream.Position = 0
                     Else
-                        If File.Exists(WatMyD & gFirmaGUID.Substring(0, 10) & "_H_" & (CStr(Konto) & GetFirma.ImageExtenzija)) Then
-                            MemoryStream = New MemoryStream(File.ReadAllBytes(WatMyD & gFirmaGUID.Substring(0, 10) & "_H_" & (CStr(Konto) & GetFirma.ImageExtenzija)))
+                        If File.Exists(mojiDokumenti & gFirmaGUID.Substring(0, 10) & "_H_" & (CStr(Konto) & GetFirma.ImageExtenzija)) Then
+                            MemoryStream = New MemoryStream(File.ReadAllBytes(mojiDokumenti & gFirmaGUID.Substring(0, 10) & "_H_" & (CStr(Konto) & GetFirma.ImageExtenzija)))
                             MemoryStream.Position = 0
                         End If
                     End If
-                    If File.Exists(WatMyD & gFirmaGUID.Substring(0, 10) & "_F_" & (CStr(Konto) & "_HQ" & GetFirma.ImageExtenzija)) Then
+                    If File.Exists(mojiDokumenti & gFirmaGUID.Substring(0, 10) & "_F_" & (CStr(Konto) & "_HQ" & GetFirma.ImageExtenzija)) Then
                         Me.PBBottom.Sizing = DevExpress.XtraPrinting.ImageSizeMode.ZoomImage
-                        MemoryStreamF = New MemoryStream(File.ReadAllBytes(WatMyD & gFirmaGUID.Substring(0, 10) & "_F_" & (CStr(Konto) & "_HQ" & GetFirma.ImageExtenzija)))
+                        MemoryStreamF = New MemoryStream(File.ReadAllBytes(mojiDokumenti & gFirmaGUID.Substring(0, 10) & "_F_" & (CStr(Konto) & "_HQ" & GetFirma.ImageExtenzija)))
                         MemoryStreamF.Position = 0
                     Else
-                        If File.Exists(WatMyD & gFirmaGUID.Substring(0, 10) & "_F_" & (CStr(Konto) & GetFirma.ImageExtenzija)) Then
-                            MemoryStreamF = New MemoryStream(File.ReadAllBytes(WatMyD & gFirmaGUID.Substring(0, 10) & "_F_" & (CStr(Konto) & GetFirma.ImageExtenzija)))
+                        If File.Exists(mojiDokumenti & gFirmaGUID.Substring(0, 10) & "_F_" & (CStr(Konto) & GetFirma.ImageExtenzija)) Then
+                            MemoryStreamF = New MemoryStream(File.ReadAllBytes(mojiDokumenti & gFirmaGUID.Substring(0, 10) & "_F_" & (CStr(Konto) & GetFirma.ImageExtenzija)))
                             MemoryStreamF.Position = 0
                         End If
                     End If
                 Else ' ***************************** Nije SKHou i FU
-                    If File.Exists(WatMyD & gFirmaGUID.Substring(0, 10) & "_H" & GetFirma.ImageExtenzija) Then
-                        MemoryStream = New MemoryStream(File.ReadAllBytes(WatMyD & gFirmaGUID.Substring(0, 10) & "_H" & GetFirma.ImageExtenzija))
+                    If File.Exists(mojiDokumenti & gFirmaGUID.Substring(0, 10) & "_H" & GetFirma.ImageExtenzija) Then
+                        MemoryStream = New MemoryStream(File.ReadAllBytes(mojiDokumenti & gFirmaGUID.Substring(0, 10) & "_H" & GetFirma.ImageExtenzija))
                         MemoryStream.Position = 0
                     End If
-                    If File.Exists(WatMyD & gFirmaGUID.Substring(0, 10) & "_F" & GetFirma.ImageExtenzija) Then
+                    If File.Exists(mojiDokumenti & gFirmaGUID.Substring(0, 10) & "_F" & GetFirma.ImageExtenzija) Then
 
-                        MemoryStreamF = New MemoryStream(File.ReadAllBytes(WatMyD & gFirmaGUID.Substring(0, 10) & "_F" & GetFirma.ImageExtenzija))
+                        MemoryStreamF = New MemoryStream(File.ReadAllBytes(mojiDokumenti & gFirmaGUID.Substring(0, 10) & "_F" & GetFirma.ImageExtenzija))
                         MemoryStreamF.Position = 0
                     End If
                 End If
