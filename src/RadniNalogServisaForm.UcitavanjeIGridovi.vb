@@ -243,13 +243,13 @@ Partial Public Class RadniNalogServisaForm
         ' Years are only fetched when gOnlineOffLine is 1, on a background thread; until then the
         ' list holds only the journal row.
         If gOnlineOffLine = 1 Then
-            Dim myleraz As New classRMZag
+            Dim clCboGodine As New classRMZag
 
-            myleraz.ClientForm = Me
-            myleraz.P09_RMZ_VD = 96
-            myleraz.CallClientCallback = AddressOf DisplayDataGodine
+            clCboGodine.ClientForm = Me
+            clCboGodine.P09_RMZ_VD = 96
+            clCboGodine.CallClientCallback = AddressOf DisplayDataGodine
 
-            GodineThread = New Thread(AddressOf myleraz.PopulateCBOGodina)
+            GodineThread = New Thread(AddressOf clCboGodine.PopulateCBOGodina)
             GodineThread.Name = "Godine"
             GodineThread.IsBackground = True
             GodineThread.Start()
