@@ -180,7 +180,7 @@ Partial Public Class RadniNalogForm
 
         isLoading = True
         clAsync = New classRMAsync(Me, Me.Name, "Zag")
-        populateThread = New System.Threading.Thread(New System.Threading.ThreadStart(Sub() clAsync.PopulateGridZagRNKlasa(_Konto, 95, lokalOstalo, lokalGod, lokalENova)))
+        populateThread = New System.Threading.Thread(New System.Threading.ThreadStart(Sub() clAsync.PopulateGridZagRNKlasa(_Konto, VrsteDokumenata.RadniNalog, lokalOstalo, lokalGod, lokalENova)))
         ' A background thread does not keep the process alive if the form closes mid-load.
         populateThread.IsBackground = True
         populateThread.Name = "PopulateGridZag"
@@ -241,7 +241,7 @@ Partial Public Class RadniNalogForm
             lokalENova = 0
             lokalGod = cboGodina.EditValue
         End If
-        dtZag = classRMZag.PopulateGridZagRN(_Konto, 95, lokalOstalo, lokalGod, lokalENova)
+        dtZag = classRMZag.PopulateGridZagRN(_Konto, VrsteDokumenata.RadniNalog, lokalOstalo, lokalGod, lokalENova)
         GCZag.DataSource = dtZag
         GVZag.ClearSelection()
         If dtZag.Rows.Count > 0 Then

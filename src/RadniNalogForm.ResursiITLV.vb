@@ -240,7 +240,7 @@ Partial Public Class RadniNalogForm
         If gOnlineOffLine = 1 Then
             Dim myGodinaClass As New classRMZag()
             myGodinaClass.ClientForm = Me
-            myGodinaClass.P09_RMZ_VD = 95
+            myGodinaClass.P09_RMZ_VD = VrsteDokumenata.RadniNalog
             myGodinaClass.CallClientCallback = New PravilaIzvodaDelegat(AddressOf DisplayDataGodine)
             GodineThread = New Threading.Thread(AddressOf myGodinaClass.PopulateCBOGodina)
             GodineThread.Name = "Godine"

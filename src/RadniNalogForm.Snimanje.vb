@@ -119,7 +119,7 @@ Partial Public Class RadniNalogForm
             .P03_RMZ_DOK = txtBroj.Text
             .P04_RMZ_DATDOK = Me.deDatum.EditValue
             .P08_RMZ_OBRJED = txtObrJed.Text
-            .P09_RMZ_VD = 95
+            .P09_RMZ_VD = VrsteDokumenata.RadniNalog
             .P11_RMZ_OTAC_ID = otacZagId
             .P12_RMZ_NAPOMENA = txtNapomena.Text
             .P13_RMZ_PARTNER = txtZaKupca.Text

@@ -229,7 +229,7 @@ Partial Public Class RadniNalogForm
         zagId = GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colRMZ_ID)
         myFazRowIndex = GVZag.FocusedRowHandle
         ' The database delete runs before rows are removed from dtZag.
-        classRMZag.Delete(s, c, 95)
+        classRMZag.Delete(s, c, VrsteDokumenata.RadniNalog)
 
         For Each dRow As DataRow In Array.ConvertAll(CType(GVZag, ColumnView).GetSelectedRows, Function(h As Integer) CType(GVZag, ColumnView).GetDataRow(h))
             dtZag.Rows.Remove(dRow)
