@@ -493,7 +493,7 @@ Partial Public Class RadniNalogServisaForm
             .P03_RMZ_DOK = txtBroj.Text
             .P04_RMZ_DATDOK = CType(deDatum.EditValue, Date)
             .P08_RMZ_OBRJED = txtObrJed.Text
-            .P09_RMZ_VD = 96
+            .P09_RMZ_VD = VrsteDokumenata.RadniNalogServisa
             .P10_RMZ_PodVD = ""
             .P12_RMZ_NAPOMENA = txtNapomena.Text
             .P24_RMZ_DOKPRATECI = txtBrojIzdatnice.Text

@@ -374,7 +374,7 @@ Partial Public Class RadniNalogServisaForm
             zagid = GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colRMZ_ID)
             myFazRowIndex = GVZag.FocusedRowHandle
 
-            classRMZag.Delete(sifre, stanje, 96)
+            classRMZag.Delete(sifre, stanje, VrsteDokumenata.RadniNalogServisa)
 
             'Agregatni select http://www.devexpress.com/Support/Center/p/S217657.aspx
 

@@ -353,7 +353,7 @@ Partial Public Class RadniNalogServisaForm
             .P04_RMZ_DATDOK = deDatum.EditValue
             .P08_RMZ_OBRJED = obrJed
             ' The document type is fixed for every header saved from this screen.
-            .P09_RMZ_VD = 96
+            .P09_RMZ_VD = VrsteDokumenata.RadniNalogServisa
             .P10_RMZ_PodVD = ""
             .P12_RMZ_NAPOMENA = txtNapomena.Text
             .P24_RMZ_DOKPRATECI = txtBrojIzdatnice.Text

@@ -246,7 +246,7 @@ Partial Public Class RadniNalogServisaForm
             Dim clCboGodine As New classRMZag
 
             clCboGodine.ClientForm = Me
-            clCboGodine.P09_RMZ_VD = 96
+            clCboGodine.P09_RMZ_VD = VrsteDokumenata.RadniNalogServisa
             clCboGodine.CallClientCallback = AddressOf DisplayDataGodine
 
             GodineThread = New Thread(AddressOf clCboGodine.PopulateCBOGodina)
@@ -404,7 +404,7 @@ Partial Public Class RadniNalogServisaForm
                 ii03 = CShort(cboGodina.EditValue)
             End If
         End If
-        dtZag = classRMZag.PopulateGridZagRNServisa(96, ii01, ii03, ii02)
+        dtZag = classRMZag.PopulateGridZagRNServisa(VrsteDokumenata.RadniNalogServisa, ii01, ii03, ii02)
         GCZag.DataSource = dtZag
         GVZag.ClearSelection()
         If dtZag.Rows.Count > 0 Then
