@@ -391,7 +391,7 @@ Partial Public Class POSForm
                         ' Ordinal compare against "AC": a sign such as "AD" waits 1 second, while
                         ' "AC", "AB" or a null sign waits 9 seconds. The wait is a busy loop of 1
                         ' ms sleeps on the UI thread, so the form does not respond until it ends.
-                        If String.CompareOrdinal(gTRINGSign, CStr("AC")) > 0 Then
+                        If String.CompareOrdinal(gTRINGSign, "AC") > 0 Then
                             Dim Rok = DateAdd(DateInterval.Second, 1, Date.Now)
                             Do
                                 System.Threading.Thread.Sleep(1)
