@@ -515,7 +515,7 @@ Partial Public Class POSForm
                     tagPOSVaga.posCommon.Claim(3000)
                     tagPOSVaga.posCommon.DeviceEnabled = True
                     '-----------------------------------------------
-                    POSVagaOPOSPesho = vagaOPOS.ReadWeight(CInt(1000))
+                    POSVagaOPOSPesho = vagaOPOS.ReadWeight(1000)
                     '-----------------------------------------------
                 Catch ex As Exception
                 End Try
