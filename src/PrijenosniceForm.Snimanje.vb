@@ -450,7 +450,7 @@ Partial Public Class PrijenosniceForm
             .Item("RMS_POS_DOKTOR") = ""
             .Item("RMS_STATUS") = 0
             ' The incoming row gets 0 as its parent line. The outgoing row points to otacStaID.
-            .Item("RMS_OTACID") = CInt(0)
+            .Item("RMS_OTACID") = 0
             .Item("RMS_USERID") = New Guid(GetUser.UserID)
             .Item("RMS_DATUM_VRIJEME") = Now
         End With
