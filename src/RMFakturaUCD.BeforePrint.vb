@@ -2,8 +2,7 @@ Partial Class RMFakturaUCD
     Inherits DevExpress.XtraReports.UI.XtraReport
 
     Private Function GetBarKodNiz(Sifra As String) As String
-        Dim Rez As String = String.Empty
-        Return Rez
+        Return String.Empty
     End Function
 
     Private Function GetNacinPlacanja(xDT As DataTable) As String
