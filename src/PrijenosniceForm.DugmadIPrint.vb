@@ -499,14 +499,14 @@ Partial Public Class PrijenosniceForm
 
         ' "[Page # of Pages #]" is a PageHeaderFooter placeholder that prints the current page and
         ' the page total.
-        Dim Naziv As String = "[Page # of Pages #]"
+        Dim brojStranice As String = "[Page # of Pages #]"
 
-        Dim Nausernik As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
+        Dim korisnik As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
 
         If GetFirma.DatumNaDokumentima Then
-            Nausernik = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now()
+            korisnik = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". " & Now()
         Else
-            Nausernik = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
+            korisnik = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
         End If
 
         Dim HeaderFooter As PageHeaderFooter = TryCast(PrintableComponentLink1.PageHeaderFooter, PageHeaderFooter)
@@ -515,7 +515,7 @@ Partial Public Class PrijenosniceForm
 
         ' The three entries fill the footer's left, centre and right slots in that order. The
         ' header is left empty.
-        HeaderFooter.Footer.Content.AddRange(New String() {Copy, Naziv, Nausernik})
+        HeaderFooter.Footer.Content.AddRange(New String() {Copy, brojStranice, korisnik})
 
         PrintableComponentLink1.CreateDocument()
         PrintableComponentLink1.ShowRibbonPreview(Me.LookAndFeel)
