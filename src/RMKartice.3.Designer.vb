@@ -1,4 +1,0 @@
-Partial Class RMKartice
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
