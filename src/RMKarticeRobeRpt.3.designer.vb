@@ -1,4 +1,0 @@
-Partial Public Class RMKarticeRobeRpt
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
