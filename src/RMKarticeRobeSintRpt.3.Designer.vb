@@ -1,4 +1,0 @@
-Partial Class RMKarticeRobeSintRpt
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
