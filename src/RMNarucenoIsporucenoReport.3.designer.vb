@@ -1,4 +1,0 @@
-Partial Class RMNarucenoIsporucenoReport
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
