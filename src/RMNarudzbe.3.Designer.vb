@@ -1,4 +1,0 @@
-Partial Class RMNarudzbe
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
