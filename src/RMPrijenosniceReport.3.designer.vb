@@ -1,4 +1,0 @@
-Partial Class RMPrijenosniceReport
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
