@@ -1,4 +1,0 @@
-Partial Class UgovorSpecifikacijaReport
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
