@@ -1,4 +1,0 @@
-Partial Class VozilaRadniNalogReportP
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class

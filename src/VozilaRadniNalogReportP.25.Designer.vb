@@ -1,4 +1,0 @@
-Partial Public Class VozilaRadniNalogReportP
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
