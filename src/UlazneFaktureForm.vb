@@ -303,54 +303,54 @@ Partial Public Class UlazneFaktureForm
 
         SetHourGlass(True)
 
-        Dim foX As Short = 0
-        Dim fooGOD As Short = 0
-        Dim fooDODGOD As Short = 0
+        Dim vrstaPerioda As Short = 0
+        Dim odGodine As Short = 0
+        Dim doGodine As Short = 0
 
         ' Dnevnik gives mode 0 with both years 0. Any other non-numeric value must have the form
         ' from-to, otherwise split(1) or CShort throws.
         If cboGodina.EditValue = "Dnevnik" Then
 
 
-            foX = 0
-            fooGOD = 0
-            fooDODGOD = 0
+            vrstaPerioda = 0
+            odGodine = 0
+            doGodine = 0
 
         ElseIf Not IsNumeric(Me.cboGodina.EditValue) Then
 
-            foX = 1
+            vrstaPerioda = 1
 
-            Dim fooArray As String = cboGodina.EditValue.ToString
+            Dim odDoGodine As String = cboGodina.EditValue.ToString
 
-            Dim split() As String = fooArray.Split(New Char() {"-"c})
+            Dim split() As String = odDoGodine.Split(New Char() {"-"c})
 
-            ' For example, "2019-2021" gives fooGOD 2019, fooDODGOD 2021 and mode 1.
-            fooGOD = CShort(split(0).ToString)
-            fooDODGOD = CShort(split(1).ToString)
+            ' For example, "2019-2021" gives odGodine 2019, doGodine 2021 and mode 1.
+            odGodine = CShort(split(0).ToString)
+            doGodine = CShort(split(1).ToString)
 
         Else
-            ' A single year such as 2021 goes in fooDODGOD with fooGOD 0 and mode 2.
-            foX = 2
+            ' A single year such as 2021 goes in doGodine with odGodine 0 and mode 2.
+            vrstaPerioda = 2
 
-            fooGOD = 0
+            odGodine = 0
 
-            fooDODGOD = cboGodina.EditValue
+            doGodine = cboGodina.EditValue
 
         End If
 
-        dtZag = classRMZag.PopulateGridUlazneFaktureZag(1, 61, foX, fooDODGOD, fooGOD)
+        dtZag = classRMZag.PopulateGridUlazneFaktureZag(1, 61, vrstaPerioda, doGodine, odGodine)
 
         GControl.DataSource = dtZag
 
         ' This runs on the freshly loaded table, so each code gets " - Naziv" appended only once.
-        Dim foo2 As Integer = 0
+        Dim i As Integer = 0
         Dim clArt1 As classArtikal
-        For foo2 = 0 To dtZag.Rows.Count - 1
+        For i = 0 To dtZag.Rows.Count - 1
 
             Try
 
-                clArt1 = New classArtikal(CStr(dtZag.Rows(foo2).Item("Sifra")))
-                dtZag.Rows(foo2).Item("Sifra") = dtZag.Rows(foo2).Item("Sifra") & " - " & clArt1.Naziv
+                clArt1 = New classArtikal(CStr(dtZag.Rows(i).Item("Sifra")))
+                dtZag.Rows(i).Item("Sifra") = dtZag.Rows(i).Item("Sifra") & " - " & clArt1.Naziv
                 clArt1.Dispose()
 
             Catch
@@ -381,40 +381,40 @@ Partial Public Class UlazneFaktureForm
 
         SetHourGlass(True)
 
-        Dim foX As Short = 0
-        Dim fooGOD As Short = 0
-        Dim fooDODGOD As Short = 0
+        Dim vrstaPerioda As Short = 0
+        Dim odGodine As Short = 0
+        Dim doGodine As Short = 0
 
         If cboGodina.EditValue = "Dnevnik" Then
 
 
-            foX = 0
-            fooGOD = 0
-            fooDODGOD = 0
+            vrstaPerioda = 0
+            odGodine = 0
+            doGodine = 0
 
         ElseIf Not IsNumeric(Me.cboGodina.EditValue) Then
 
-            foX = 1
+            vrstaPerioda = 1
 
-            Dim fooArray As String = cboGodina.EditValue.ToString
+            Dim odDoGodine As String = cboGodina.EditValue.ToString
 
-            Dim split() As String = fooArray.Split(New Char() {"-"c})
+            Dim split() As String = odDoGodine.Split(New Char() {"-"c})
 
-            fooGOD = CShort(split(0).ToString)
-            fooDODGOD = CShort(split(1).ToString)
+            odGodine = CShort(split(0).ToString)
+            doGodine = CShort(split(1).ToString)
 
         Else
-            foX = 2
+            vrstaPerioda = 2
 
-            fooGOD = 0
+            odGodine = 0
 
-            fooDODGOD = cboGodina.EditValue
+            doGodine = cboGodina.EditValue
 
         End If
 
         clAsync = New classRMAsync(Me, MyBase.Name, "Zag")
 
-        populateThread = New Threading.Thread(Sub() clAsync.PopulateGridZaglavlja(101, 1, 61, foX, fooDODGOD, fooGOD))
+        populateThread = New Threading.Thread(Sub() clAsync.PopulateGridZaglavlja(101, 1, 61, vrstaPerioda, doGodine, odGodine))
         ' A background thread does not keep the process alive after the form and application
         ' close.
         populateThread.IsBackground = True
