@@ -560,7 +560,7 @@ Partial Public Class TouchPOSForm
 
     Private Sub UnosNovca_TRING(ByVal iznos As Decimal)
         Dim myStreamXML As Stream = Nothing
-        Dim grska As String = ""
+        Dim greska As String = ""
 
         cTRING = New classTringXML(FiskOutG, CInt(FiskInG))
         ' The sign chooses the direction. A cash-out is sent as the absolute amount, and zero goes
@@ -570,10 +570,10 @@ Partial Public Class TouchPOSForm
         Else
             myStreamXML = cTRING.povratnovca(CStr(System.Math.Abs(iznos)))
         End If
-        cTRING.PosaljiServeru(myStreamXML, grska)
+        cTRING.PosaljiServeru(myStreamXML, greska)
 
-        If Not String.IsNullOrEmpty(grska) Then
-            ErrorMessage("Došlo je do greške prilikom procedure unosa/povrata novca." + vbNewLine + grska)
+        If Not String.IsNullOrEmpty(greska) Then
+            ErrorMessage("Došlo je do greške prilikom procedure unosa/povrata novca." + vbNewLine + greska)
         End If
 
         If Not myStreamXML Is Nothing Then myStreamXML.Dispose()

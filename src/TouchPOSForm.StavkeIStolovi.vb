@@ -100,34 +100,34 @@ Partial Public Class TouchPOSForm
             End If
         End With
         If pozicijaUKarticiFokusa = -1 Then
-            Dim drayayay As DataRow
-            drayayay = CType(GCRacun.DataSource, DataTable).NewRow
-            drayayay("RMS_ID") = staID
-            drayayay("RMZ_ID") = zagID
-            drayayay("RMS_SIFRA") = myArtikalStruktura.Sifra
-            drayayay("ART_NAZIV") = myArtikalStruktura.Naziv
-            drayayay("RMS_IZLAZ") = izlaz
-            drayayay("RMS_NC") = FMDec(clSta.P09_RMS_NC, gNC)
-            drayayay("RMS_MARZA") = FMDec(clSta.P10_RMS_MARZA, gZ)
-            drayayay("RMS_VPC") = FMDec(clSta.P11_RMS_VPC, gZ)
-            drayayay("RMS_POREZ") = FMDec(clSta.P19_RMS_POREZ, 10)
-            drayayay("RMS_MPC") = FMDec(clSta.P12_RMS_MPC, 2)
-            drayayay("RMS_POPUSTPOS") = FMDec(clSta.P13_RMS_POPUSTPOS, 2)
-            drayayay("RMS_POPUSTV") = clSta.P14_RMS_POPUSTV
-            drayayay("RMS_POPUSTOPIS") = clSta.P16_RMS_POPUSTOPIS
-            drayayay("RMS_POPUSTRACUNICA") = clSta.P15_RMS_POPUSTRACUNICA
-            drayayay("RMS_IZLAZNV") = FMDec(clSta.P25_RMS_IZLAZNV, 2)
-            drayayay("RMS_IZLAZMARZAV") = FMDec(clSta.P26_RMS_IZLAZMARZAV, 2)
-            drayayay("RMS_IZLAZVPV") = FMDec(clSta.P27_RMS_IZLAZVPV, 2)
-            drayayay("RMS_IZLAZPOREZV") = FMDec(clSta.P28_RMS_IZLAZPOREZV, 2)
-            drayayay("RMS_IZLAZMPV") = FMDec(clSta.P29_RMS_IZLAZMPV, 2)
-            drayayay("RMS_TARIFA") = myArtikalStruktura.Tarifa
-            drayayay("RMS_POREZPOS") = FMDec(CDec(myArtikalStruktura.PorezPos), 2)
-            drayayay("ART_POS_PLUKASE") = myArtikalStruktura.POS_PLUKase
-            drayayay("ART_JM") = myArtikalStruktura.JM
-            drayayay("RMS_UNESENIBARKOD") = myArtikalStruktura.BarKodPronadjeni
-            drayayay("RMS_DODATNIOPIS") = Instrukcije
-            CType(GCRacun.DataSource, DataTable).Rows.Add(drayayay)
+            Dim noviRed As DataRow
+            noviRed = CType(GCRacun.DataSource, DataTable).NewRow
+            noviRed("RMS_ID") = staID
+            noviRed("RMZ_ID") = zagID
+            noviRed("RMS_SIFRA") = myArtikalStruktura.Sifra
+            noviRed("ART_NAZIV") = myArtikalStruktura.Naziv
+            noviRed("RMS_IZLAZ") = izlaz
+            noviRed("RMS_NC") = FMDec(clSta.P09_RMS_NC, gNC)
+            noviRed("RMS_MARZA") = FMDec(clSta.P10_RMS_MARZA, gZ)
+            noviRed("RMS_VPC") = FMDec(clSta.P11_RMS_VPC, gZ)
+            noviRed("RMS_POREZ") = FMDec(clSta.P19_RMS_POREZ, 10)
+            noviRed("RMS_MPC") = FMDec(clSta.P12_RMS_MPC, 2)
+            noviRed("RMS_POPUSTPOS") = FMDec(clSta.P13_RMS_POPUSTPOS, 2)
+            noviRed("RMS_POPUSTV") = clSta.P14_RMS_POPUSTV
+            noviRed("RMS_POPUSTOPIS") = clSta.P16_RMS_POPUSTOPIS
+            noviRed("RMS_POPUSTRACUNICA") = clSta.P15_RMS_POPUSTRACUNICA
+            noviRed("RMS_IZLAZNV") = FMDec(clSta.P25_RMS_IZLAZNV, 2)
+            noviRed("RMS_IZLAZMARZAV") = FMDec(clSta.P26_RMS_IZLAZMARZAV, 2)
+            noviRed("RMS_IZLAZVPV") = FMDec(clSta.P27_RMS_IZLAZVPV, 2)
+            noviRed("RMS_IZLAZPOREZV") = FMDec(clSta.P28_RMS_IZLAZPOREZV, 2)
+            noviRed("RMS_IZLAZMPV") = FMDec(clSta.P29_RMS_IZLAZMPV, 2)
+            noviRed("RMS_TARIFA") = myArtikalStruktura.Tarifa
+            noviRed("RMS_POREZPOS") = FMDec(CDec(myArtikalStruktura.PorezPos), 2)
+            noviRed("ART_POS_PLUKASE") = myArtikalStruktura.POS_PLUKase
+            noviRed("ART_JM") = myArtikalStruktura.JM
+            noviRed("RMS_UNESENIBARKOD") = myArtikalStruktura.BarKodPronadjeni
+            noviRed("RMS_DODATNIOPIS") = Instrukcije
+            CType(GCRacun.DataSource, DataTable).Rows.Add(noviRed)
             ' Moves focus toward the last row so the new item is in view.
             grd.SelectRow(grd.RowCount)
             grd.MoveBy(grd.RowCount)
