@@ -156,7 +156,7 @@ Partial Public Class RMNarudzbeKupacaForm
     Private Sub LoadZaglavlje()
     ' funkcija treba da cita postojece vrijednosti iz baze i stavi u objekat clZag
 
-        Dim zzz As classRMZag
+        Dim zaglavlje As classRMZag
 
         ' If the focused header is a group row, the ID comes from the first data row under that
         ' group, because a group row has no RMZ_ID cell of its own.
@@ -169,27 +169,27 @@ Partial Public Class RMNarudzbeKupacaForm
         ' Create new object clZag
         clZag = New classRMZag(zagid)
 
-        zzz = clZag
+        zaglavlje = clZag
 
-        txtBroj.Text = zzz.P03_RMZ_DOK
-        deDatum.EditValue = zzz.P04_RMZ_DATDOK
+        txtBroj.Text = zaglavlje.P03_RMZ_DOK
+        deDatum.EditValue = zaglavlje.P04_RMZ_DATDOK
 
-        txtKupac.Text = zzz.P13_RMZ_PARTNER
-        partnerKonto = zzz.P14_RMZ_KONTOPAR
-        txtPrimalac.Text = zzz.P15_RMZ_PRIMALAC
-        txtPrimalacOpis.Text = zzz.P16_RMZ_PRIMALACOPIS
+        txtKupac.Text = zaglavlje.P13_RMZ_PARTNER
+        partnerKonto = zaglavlje.P14_RMZ_KONTOPAR
+        txtPrimalac.Text = zaglavlje.P15_RMZ_PRIMALAC
+        txtPrimalacOpis.Text = zaglavlje.P16_RMZ_PRIMALACOPIS
 
-        txtNapomena.Text = zzz.P12_RMZ_NAPOMENA
-        txtNapomena2.Text = zzz.P24_RMZ_DOKPRATECI
+        txtNapomena.Text = zaglavlje.P12_RMZ_NAPOMENA
+        txtNapomena2.Text = zaglavlje.P24_RMZ_DOKPRATECI
 
-        deDatumIsporuke.EditValue = MinDatumToNothing(zzz.P25_RMZ_DATDOKPRATECI)
+        deDatumIsporuke.EditValue = MinDatumToNothing(zaglavlje.P25_RMZ_DATDOKPRATECI)
 
         ' Combo index is status minus one (status 2 gives index 1), except that status 5 also
         ' selects index 3.
-        If zzz.P30_RMZ_POS_STATUS = 5 Then
+        If zaglavlje.P30_RMZ_POS_STATUS = 5 Then
             cboStatus.SelectedIndex = 3
         Else
-            cboStatus.SelectedIndex = zzz.P30_RMZ_POS_STATUS - 1
+            cboStatus.SelectedIndex = zaglavlje.P30_RMZ_POS_STATUS - 1
         End If
 
         ' cboNacinPlacanja popuniti iz tabele Nacin Placanja i setovati cboNacinPlacanja 
@@ -202,7 +202,7 @@ Partial Public Class RMNarudzbeKupacaForm
             If (obj IsNot Nothing) Then
                 Dim slovo As String = obj.ToString()
                 indexOfItem = slovo.IndexOf(".")
-                If slovo.Substring(0, indexOfItem) = CStr(zzz.P31_RMZ_POS_STOL) Then
+                If slovo.Substring(0, indexOfItem) = CStr(zaglavlje.P31_RMZ_POS_STOL) Then
                     cboNacinPlacanja.SelectedIndex = i
                     Exit For
                 End If
@@ -210,10 +210,10 @@ Partial Public Class RMNarudzbeKupacaForm
 
         Next i
 
-        txtNapomena.Text = zzz.P12_RMZ_NAPOMENA
-        txtOznaka.Text = NullToPrazno(zzz.P48_RMZ_NARUDZBA)
+        txtNapomena.Text = zaglavlje.P12_RMZ_NAPOMENA
+        txtOznaka.Text = NullToPrazno(zaglavlje.P48_RMZ_NARUDZBA)
 
-        txtObrJed.Text = NullToPrazno(zzz.P08_RMZ_OBRJED)
+        txtObrJed.Text = NullToPrazno(zaglavlje.P08_RMZ_OBRJED)
         If txtObrJed.Text <> "" Then
             lbnObrJed.Text = classObrJed.GetObrJedNaziv(txtObrJed.Text)
         Else
@@ -238,7 +238,7 @@ Partial Public Class RMNarudzbeKupacaForm
         ' funkcija treba da cita postojece vrijednosti iz baze i stavi ih u objekat clSta
 
         ' Create new object clSta
-        Dim zzz As classRMSta
+        Dim zaglavlje As classRMSta
 
         staid = GVSta.GetRowCellValue(GVSta.FocusedRowHandle, colRMS_ID)
         clSta = New classRMSta(staid)
@@ -252,27 +252,27 @@ Partial Public Class RMNarudzbeKupacaForm
             GVSta.SelectRow(row)
         End If
 
-        zzz = clSta
+        zaglavlje = clSta
 
-        txtSifra.EditValue = zzz.P03_RMS_SIFRA
+        txtSifra.EditValue = zaglavlje.P03_RMS_SIFRA
 
-        myArtikalStruktura = classCjenovnik.GetArtikalNameEx(zzz.P03_RMS_SIFRA, _Konto, False)
+        myArtikalStruktura = classCjenovnik.GetArtikalNameEx(zaglavlje.P03_RMS_SIFRA, _Konto, False)
         lbnKataloski.Text = myArtikalStruktura.KatBr
         lbnNaziv.Text = myArtikalStruktura.Naziv & " (" & myArtikalStruktura.JM & ")"
         lbnGrupa.Text = myArtikalStruktura.GrupaNaziv
         lbnPakovanje.Text = myArtikalStruktura.Pakovanje
 
-        txtTarifa.Text = zzz.P17_RMS_TARIFA
-        txtPorezPos.EditValue = FMDec(zzz.P18_RMS_POREZPOS, 2)
-        ceKolicina.EditValue = FMDec(zzz.P04_RMS_ULAZ, gK)
-        ceVPC.EditValue = FMDec(zzz.P11_RMS_VPC, gZ)
-        txtPorez.Text = FMDec(zzz.P19_RMS_POREZ, 2)
+        txtTarifa.Text = zaglavlje.P17_RMS_TARIFA
+        txtPorezPos.EditValue = FMDec(zaglavlje.P18_RMS_POREZPOS, 2)
+        ceKolicina.EditValue = FMDec(zaglavlje.P04_RMS_ULAZ, gK)
+        ceVPC.EditValue = FMDec(zaglavlje.P11_RMS_VPC, gZ)
+        txtPorez.Text = FMDec(zaglavlje.P19_RMS_POREZ, 2)
         ' Tag keeps the tax rate at 10 decimals for later calculation, while the text shows only
         ' 2.
-        txtPorez.Tag = FMDec(zzz.P19_RMS_POREZ, 10)
+        txtPorez.Tag = FMDec(zaglavlje.P19_RMS_POREZ, 10)
         ' This property stores the line's tax amount, formatted to 2 decimals.
-        txtPorez.Properties.AccessibleDescription = FormatNumber(zzz.P23_RMS_ULAZPOREZV, 2)
-        ceMPC.EditValue = FMDec(zzz.P12_RMS_MPC, 2)
+        txtPorez.Properties.AccessibleDescription = FormatNumber(zaglavlje.P23_RMS_ULAZPOREZV, 2)
+        ceMPC.EditValue = FMDec(zaglavlje.P12_RMS_MPC, 2)
         ' Discounted unit prices start at zero and are only filled below when quantity is
         ' non-zero.
         ceVPCPopust.EditValue = FMDec(0, gZ)
@@ -280,37 +280,37 @@ Partial Public Class RMNarudzbeKupacaForm
         ' Retail orders show the discount percent to 2 decimals; other kinds use one more decimal
         ' than gZ.
         If _vrstaDokumenta = VrsteDokumenata.NarudzbeOdKupacaMal Then
-            cePopustPos.EditValue = FMDec(zzz.P13_RMS_POPUSTPOS, 2)
+            cePopustPos.EditValue = FMDec(zaglavlje.P13_RMS_POPUSTPOS, 2)
         Else
-            cePopustPos.EditValue = FMDec(zzz.P13_RMS_POPUSTPOS, gZ + 1)
+            cePopustPos.EditValue = FMDec(zaglavlje.P13_RMS_POPUSTPOS, gZ + 1)
         End If
 
-        cePopust.EditValue = FMDec(zzz.P14_RMS_POPUSTV, gZ)
-        txtPopustOpis.EditValue = classPolitike.BazaToDisplay_Naziv(zzz.P16_RMS_POPUSTOPIS)
+        cePopust.EditValue = FMDec(zaglavlje.P14_RMS_POPUSTV, gZ)
+        txtPopustOpis.EditValue = classPolitike.BazaToDisplay_Naziv(zaglavlje.P16_RMS_POPUSTOPIS)
         ' Tag keeps the raw database value; the editor shows only its display form.
-        txtPopustOpis.Tag = zzz.P16_RMS_POPUSTOPIS
-        txtPopustracunica.EditValue = classPolitike.BazaToDisplay_Broj(zzz.P15_RMS_POPUSTRACUNICA)
-        txtPopustracunica.Tag = zzz.P15_RMS_POPUSTRACUNICA
+        txtPopustOpis.Tag = zaglavlje.P16_RMS_POPUSTOPIS
+        txtPopustracunica.EditValue = classPolitike.BazaToDisplay_Broj(zaglavlje.P15_RMS_POPUSTRACUNICA)
+        txtPopustracunica.Tag = zaglavlje.P15_RMS_POPUSTRACUNICA
 
-        ceIznosSa.EditValue = FMDec(zzz.P24_RMS_ULAZMPV, 2)
-        ceIznosBez.EditValue = FMDec(zzz.P22_RMS_ULAZVPV, 2)
+        ceIznosSa.EditValue = FMDec(zaglavlje.P24_RMS_ULAZMPV, 2)
+        ceIznosBez.EditValue = FMDec(zaglavlje.P22_RMS_ULAZVPV, 2)
 
         ' Guards the divisions below against zero quantity. For example, ULAZVPV 150 over ULAZ 3
         ' gives a unit price of 50.
         If ceKolicina.EditValue <> 0 Then ' u nekim formama ide na ove dvije informacije
-            ceVPCPopust.EditValue = FMDec(zzz.P22_RMS_ULAZVPV / zzz.P04_RMS_ULAZ, gZ)
-            ceMPCPopust.EditValue = FMDec(zzz.P24_RMS_ULAZMPV / zzz.P04_RMS_ULAZ, 2)
+            ceVPCPopust.EditValue = FMDec(zaglavlje.P22_RMS_ULAZVPV / zaglavlje.P04_RMS_ULAZ, gZ)
+            ceMPCPopust.EditValue = FMDec(zaglavlje.P24_RMS_ULAZMPV / zaglavlje.P04_RMS_ULAZ, 2)
         End If
 
-        txtDodatniOpis.EditValue = zzz.P33_RMS_DODATNIOPIS
+        txtDodatniOpis.EditValue = zaglavlje.P33_RMS_DODATNIOPIS
 
-        _NC = zzz.P09_RMS_NC
-        _Marza = zzz.P10_RMS_MARZA
+        _NC = zaglavlje.P09_RMS_NC
+        _Marza = zaglavlje.P10_RMS_MARZA
 
-        If zzz.P09_RMS_NC <> 0 Then
+        If zaglavlje.P09_RMS_NC <> 0 Then
             ' Markup percent is (VPC - NC) / NC * 100, so VPC 120 on NC 100 gives 20. A zero NC
             ' cannot be divided by and is shown as 100.
-            _MarzaPos = FMDec((zzz.P11_RMS_VPC - zzz.P09_RMS_NC) / zzz.P09_RMS_NC * 100, gZ + 1)
+            _MarzaPos = FMDec((zaglavlje.P11_RMS_VPC - zaglavlje.P09_RMS_NC) / zaglavlje.P09_RMS_NC * 100, gZ + 1)
         Else
             _MarzaPos = FMDec(100, gZ + 1)
         End If
@@ -440,17 +440,17 @@ Partial Public Class RMNarudzbeKupacaForm
             End If
         Else
 
-            Dim cParner = New PartneriForm(1) ' pozivam partnere za unos
+            Dim partneriForma = New PartneriForm(1) ' pozivam partnere za unos
 
             ' A leading "-" makes the picker search by name instead of by code.
             If ctl.Text.StartsWith("-") Then
-                cParner.VrstaPoziva = VrstaPozivaEnum.Naziv
+                partneriForma.VrstaPoziva = VrstaPozivaEnum.Naziv
             End If
 
             trenutnidelegatPartner = "Kupac"
-            cParner.SetPartnerPuniCallBack = New SetPartnerPuniDelegat(AddressOf Me.PartnerPuniCallBack)
-            cParner.PosiljalacVrijednost = ctl.Text ' prosljedjujem tekst koji je unesen u SearchLookUpEdit
-            If (cParner.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
+            partneriForma.SetPartnerPuniCallBack = New SetPartnerPuniDelegat(AddressOf Me.PartnerPuniCallBack)
+            partneriForma.PosiljalacVrijednost = ctl.Text ' prosljedjujem tekst koji je unesen u SearchLookUpEdit
+            If (partneriForma.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
 
                 ' selektuj partnera u matici
                 cPartner = New classPartneri(txtKupac.Text)
@@ -461,8 +461,8 @@ Partial Public Class RMNarudzbeKupacaForm
                 lbnKupac.Text = ""
                 KupacLostFocus = False
             End If
-            cParner.Close()
-            cParner.Dispose()
+            partneriForma.Close()
+            partneriForma.Dispose()
 
         End If
         cPartner.Dispose()
@@ -479,23 +479,23 @@ Partial Public Class RMNarudzbeKupacaForm
         If Not cPartner.Naziv = "" Then
             txtPrimalacOpis.Text = cPartner.PuniOpisPrimaoca
         Else
-            Dim cParneraForma = New PartneriForm(1)
+            Dim partneriForma = New PartneriForm(1)
 
             If ctl.Text.StartsWith("-") Then
-                cParneraForma.VrstaPoziva = VrstaPozivaEnum.Naziv
+                partneriForma.VrstaPoziva = VrstaPozivaEnum.Naziv
             End If
 
-            cParneraForma.SetPrimalacCallBack = New SetPrimalacOpisDelegat(AddressOf Me.PrimalacOpisCallBack)
-            cParneraForma.PosiljalacVrijednost = ctl.Text
+            partneriForma.SetPrimalacCallBack = New SetPrimalacOpisDelegat(AddressOf Me.PrimalacOpisCallBack)
+            partneriForma.PosiljalacVrijednost = ctl.Text
             ' A cancelled picker clears both recipient fields and returns False, which keeps focus
             ' here.
-            If cParneraForma.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then
+            If partneriForma.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then
                 ctl.Text = String.Empty
                 txtPrimalacOpis.Text = String.Empty
                 PrimalacLostFocus = False
             End If
-            cParneraForma.Close()
-            cParneraForma.Dispose()
+            partneriForma.Close()
+            partneriForma.Dispose()
 
         End If
         cPartner.Dispose()
@@ -503,22 +503,22 @@ Partial Public Class RMNarudzbeKupacaForm
     End Function
 
     Private Sub lblKupac_Click(sender As Object, e As EventArgs) Handles lblKupac.Click
-        Using cParner As New PartneriForm(1)
+        Using partneriForma As New PartneriForm(1)
             trenutnidelegatPartner = "Kupac"
-            cParner.SetPartnerPuniCallBack = New SetPartnerPuniDelegat(AddressOf Me.PartnerPuniCallBack)
-            cParner.StartPosition = FormStartPosition.WindowsDefaultLocation
-            cParner.ShowDialog(Me)
-            cParner.Close()
+            partneriForma.SetPartnerPuniCallBack = New SetPartnerPuniDelegat(AddressOf Me.PartnerPuniCallBack)
+            partneriForma.StartPosition = FormStartPosition.WindowsDefaultLocation
+            partneriForma.ShowDialog(Me)
+            partneriForma.Close()
         End Using
 
     End Sub
 
     Private Sub lblPrimalac_Click(sender As Object, e As EventArgs) Handles lblPrimalac.Click
-        Using cParneraForma = New PartneriForm(1)
-            cParneraForma.SetPrimalacCallBack = New SetPrimalacOpisDelegat(AddressOf Me.PrimalacOpisCallBack)
-            cParneraForma.PosiljalacVrijednost = String.Empty
-            cParneraForma.ShowDialog(Me)
-            cParneraForma.Close()
+        Using partneriForma = New PartneriForm(1)
+            partneriForma.SetPrimalacCallBack = New SetPrimalacOpisDelegat(AddressOf Me.PrimalacOpisCallBack)
+            partneriForma.PosiljalacVrijednost = String.Empty
+            partneriForma.ShowDialog(Me)
+            partneriForma.Close()
         End Using
     End Sub
 

@@ -743,9 +743,9 @@ Partial Public Class RMNarudzbeKupacaForm
             ' The contract items load only in online mode and only for a nonzero contract ID.
             ' NullToNula turns a null into 0.
             If gOnlineOffLine = 1 Then
-                Dim bjoir As Decimal = NullToNula(GVZag.GetRowCellValue(e.FocusedRowHandle, Me.colRMZ_REAL_UGOVORID))
+                Dim ugovorID As Decimal = NullToNula(GVZag.GetRowCellValue(e.FocusedRowHandle, Me.colRMZ_REAL_UGOVORID))
 
-                If bjoir <> 0 Then
+                If ugovorID <> 0 Then
 
                     cPartner = New classPartneri(NullToPrazno(GVZag.GetRowCellValue(e.FocusedRowHandle, colRMZ_PARTNER)))
                     NapuniUgovorneStavke(GVZag.GetRowCellValue(e.FocusedRowHandle, Me.colRMZ_REAL_UGOVORID))
