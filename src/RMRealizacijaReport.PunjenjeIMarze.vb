@@ -24,7 +24,7 @@ Partial Public Class RMRealizacijaReport
         '-----------------------------------------
         Dim bZIPovano As Boolean = False
         Dim bytearrayZIP() As Byte
-        Dim sEX3 As String = ""
+        Dim sPoruka As String = ""
 
         Dim dsKonacni As New DataSet
         '-----------------------------------------
@@ -35,18 +35,18 @@ Partial Public Class RMRealizacijaReport
         CRM.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudRMServisi3"))
 
         Try
-            ' sEX3 and bZIPovano are read after the call as the service's message and its
+            ' sPoruka and bZIPovano are read after the call as the service's message and its
             ' compression flag.
-            bytearrayZIP = CRM.Report_RealizacijeRazno(gFirmaGUID, DSSource, OdDatum, DoDatuma, GrupnaPolja, KontrolnoPolje, BooleanUBit(DnevnaObrada), False, ProizvUvoznik, ObrJedPrimalac, gLanguage, VrstaJM, 0, sEX3, bZIPovano)
+            bytearrayZIP = CRM.Report_RealizacijeRazno(gFirmaGUID, DSSource, OdDatum, DoDatuma, GrupnaPolja, KontrolnoPolje, BooleanUBit(DnevnaObrada), False, ProizvUvoznik, ObrJedPrimalac, gLanguage, VrstaJM, 0, sPoruka, bZIPovano)
             CRM.Close()
 
-            If Not String.IsNullOrEmpty(sEX3) Then
+            If Not String.IsNullOrEmpty(sPoruka) Then
                 ' A message starting with "TIME:" is only shown in a notepad and the report still
                 ' builds. Any other non-empty message is a warning and stops the build.
-                If sEX3.StartsWith("TIME:") Then
-                    MyNotePad(sEX3)
+                If sPoruka.StartsWith("TIME:") Then
+                    MyNotePad(sPoruka)
                 Else
-                    WarningMessage(sEX3)
+                    WarningMessage(sPoruka)
                     SetHourGlass(False)
                     Return
                 End If
