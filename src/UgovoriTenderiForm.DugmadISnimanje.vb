@@ -228,14 +228,14 @@ Partial Public Class UgovoriTenderiForm
                 NovaStavka(False)
             Else
 
-                Dim OldFARI As Integer
-                OldFARI = GVSta.FocusedRowHandle
+                Dim stariFokusiraniRed As Integer
+                stariFokusiraniRed = GVSta.FocusedRowHandle
 
                 ' After an edit, focus moves to the next item. If MoveNext cannot move because
                 ' this is the last row, editing ends; otherwise the next item opens for editing.
                 GVSta.MoveNext()
 
-                If OldFARI = GVSta.FocusedRowHandle Then
+                If stariFokusiraniRed = GVSta.FocusedRowHandle Then
                     SwitchControls(False)
                     LockBasicWindow(0)
                 Else
