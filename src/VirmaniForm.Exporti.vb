@@ -557,10 +557,10 @@ Partial Public Class VirmaniForm
         SFD.FilterIndex = 0
         SFD.DefaultExt = "txt"
         SFD.Filter = "TXT Files (*.txt)|*.txt"
-        Dim LTwin As String = ""
+        Dim sOdgovor As String = ""
         ' The export is built before the save dialog opens. It therefore runs, and can throw, even
         ' when the user cancels.
-        fileData = classVirmani.Export_Union(LTwin)
+        fileData = classVirmani.Export_Union(sOdgovor)
 
         If SFD.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             File.WriteAllBytes(SFD.FileName, fileData)
