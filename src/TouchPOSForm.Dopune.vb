@@ -31,7 +31,7 @@ Partial Public Class TouchPOSForm
     ''' default payment dtNP, as an order document (30 + myVS, as the payment screen gets for
     ''' tables) of the logged-in waiter. PokreniSnimanjeEnd then prints the order and the coupons.
     ''' </summary>
-    Private Sub SnimiThreadGotovinaUradziChinese(ByVal dtNP As DataTable, ByVal brojStolaNarudzbe As Integer)
+    Private Sub SnimiNarudzbuStola(ByVal dtNP As DataTable, ByVal brojStolaNarudzbe As Integer)
         PokreniSnimanje(myKupac, String.Empty, String.Empty, GetKasa.Skladiste, GetKasa.Kasa, dtSnimanja, dtNP,
                         CShort(30 + myVS), CShort(brojStolaNarudzbe), New Guid(clKonobar.UserID), clKonobar)
     End Sub

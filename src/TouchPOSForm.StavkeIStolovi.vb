@@ -351,7 +351,7 @@ Partial Public Class TouchPOSForm
                 ' The worker gets a copy, so adding or removing items on the grid afterwards does
                 ' not change the order being saved.
                 dtSnimanja = CType(GCRacun.DataSource, DataTable).Copy
-                SnimiThread = New Thread(Sub() SnimiThreadGotovinaUradziChinese(dtNP, brojStolaNarudzbe))
+                SnimiThread = New Thread(Sub() SnimiNarudzbuStola(dtNP, brojStolaNarudzbe))
                 ' Closing the application does not wait for a background thread, so a save still
                 ' running ends with the process.
                 SnimiThread.IsBackground = True
@@ -392,7 +392,7 @@ Partial Public Class TouchPOSForm
                 PostaviPraznogKupca()
                 dtSnimanja = New DataTable("DTStavke")
                 dtSnimanja = CType(GCRacun.DataSource, DataTable).Copy
-                SnimiThread = New Thread(Sub() SnimiThreadGotovinaUradziChinese(dtNP, brojStolaNarudzbe))
+                SnimiThread = New Thread(Sub() SnimiNarudzbuStola(dtNP, brojStolaNarudzbe))
                 SnimiThread.IsBackground = True
                 SnimiThread.Name = "Snimanje"
                 SnimiThread.Start()
