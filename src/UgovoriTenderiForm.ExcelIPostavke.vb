@@ -372,7 +372,7 @@ Partial Public Class UgovoriTenderiForm
         Dim i As Integer = 0
         ' The contract id is read when the import returns, so it is taken from whichever header
         ' row is focused at that moment.
-        Dim who As Integer = CInt(GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colUG_ID))
+        Dim ugovorID As Integer = CInt(GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colUG_ID))
 
         SetHourGlass(True)
         ' Nothing is imported when the table is missing, has no rows or has fewer than two
@@ -449,7 +449,7 @@ Partial Public Class UgovoriTenderiForm
                         Try
                             ' A non-empty reply is a rejection message and the lines are not
                             ' reloaded. An empty reply reloads the contract's lines.
-                            msg = ws.tbrNeRealSta_ImportExcel_Novi(gFirmaGUID, myExportSimple, who)
+                            msg = ws.tbrNeRealSta_ImportExcel_Novi(gFirmaGUID, myExportSimple, ugovorID)
                             If msg <> "" Then
                                 WarningMessage(msg)
                                 SetHourGlass(False)
@@ -467,7 +467,7 @@ Partial Public Class UgovoriTenderiForm
                                 ws.Close()
                             End If
                         End Try
-                        PopulateGridStavke(who)
+                        PopulateGridStavke(ugovorID)
                     Catch ex As Exception
                         SetHourGlass(False)
                         WarningMessage(ex.Message)
