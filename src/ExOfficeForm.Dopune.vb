@@ -1,4 +1,4 @@
-' Handlers of ExOfficeForm's buttons that no code joined (issue 16): each calls the screen's own methods and
+' Handlers of ExOfficeForm's buttons that no code joined: each calls the screen's own methods and
 ' the header/item classes' save and post routines.
 Partial Class ExOfficeForm
 
