@@ -98,7 +98,7 @@ Public Class CRMBAForm
         ' CDate on the editors below needs both dates set, and this fills any that are empty.
         DefaultDates()
 
-        Dim SvaJelAnottcheckd As Int16 = 0              ' 0 - nije, 1 - jeste
+        Dim SviOznaceni As Int16 = 0              ' 0 - nije, 1 - jeste
 
         Dim q As Int32 = 0
         Dim row As DataRow
@@ -112,7 +112,7 @@ Public Class CRMBAForm
         End If
 
         ' Flag 1 means every row in the user grid is checked.
-        If q = GVUsers.RowCount Then SvaJelAnottcheckd = 1
+        If q = GVUsers.RowCount Then SviOznaceni = 1
 
         ' Builds a quoted, comma-separated ID list, e.g. IDs 5 and 12 give "'5','12'".
         For q = 0 To selektiranO.SelectedCount - 1
@@ -125,7 +125,7 @@ Public Class CRMBAForm
         Next
 
         Dim dt As New DataTable
-        dt = CRM_BA_PopusteGRID(CDate(Me.deOdDatuma.EditValue), CDate(Me.deDodatuma.EditValue), dataKupci, SvaJelAnottcheckd)
+        dt = CRM_BA_PopusteGRID(CDate(Me.deOdDatuma.EditValue), CDate(Me.deDodatuma.EditValue), dataKupci, SviOznaceni)
         If Not dt Is Nothing Then
             GCBA.DataSource = dt
         Else
