@@ -86,7 +86,7 @@ Public Class FaktureSplitForm
 
         Dim SelectedCount As Integer
         Dim i As Integer
-        Dim Istaline$ = ""
+        Dim idStavki$ = ""
         Dim NewFakID As Integer = 0
 
         ' With nothing checked, the user is warned, the grid gets focus and the dialog stays open.
@@ -107,15 +107,15 @@ Public Class FaktureSplitForm
 
             Dim SELVALUE As Object = GVSta.GetRowCellValue(i, "CheckMarkSelection")
             If SELVALUE IsNot Nothing AndAlso CBool(SELVALUE) = True Then
-                If Istaline = "" Then
-                    Istaline = row.Item("RMS_ID")
+                If idStavki = "" Then
+                    idStavki = row.Item("RMS_ID")
                 Else
-                    Istaline = Istaline & "," & row.Item("RMS_ID")
+                    idStavki = idStavki & "," & row.Item("RMS_ID")
                 End If
             End If
         Next
 
-        If Istaline = "" Then
+        If idStavki = "" Then
             WarningMessage(String.Format("{0} - {1}", LR(175, -1), Text))
             GCSta.Focus()
             GCSta.Select()
@@ -124,7 +124,7 @@ Public Class FaktureSplitForm
 
         ' Sends the RMS_ID values of the checked rows as one comma-separated list in grid order,
         ' e.g. checked rows with ids 12 and 15 give "12,15".
-        NewFakID = classRMZag.CijepanjeDokumenta(MyZagID, Istaline)
+        NewFakID = classRMZag.CijepanjeDokumenta(MyZagID, idStavki)
 
         ' The form closes even with no callback set, so the caller gets the new number only
         ' through MyCallBack.
