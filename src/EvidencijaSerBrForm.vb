@@ -606,17 +606,17 @@ Public Class EvidencijaSerBrForm
             End If
         End If
 
-        Dim gkreza As String = ""
+        Dim greska As String = ""
         If (myVD = VrsteDokumenata.MaloprodajnePrijenosnice Or myVD = VrsteDokumenata.ProizvodnePrijenosnice Or myVD = VrsteDokumenata.VeleprodajnePrijenosnice) AndAlso myTIP = 3 Then
             ' The save then covers both headers. Example: "120,95" for a transfer 120 from
             ' document 95.
             SB_STAIDs = SB_STAIDs & "," & myPolaznoZagID
         End If
-        gkreza = classRMSta.SerijskiSnimi_DT_ZagID(SB_STAIDs, dt, myTIP)
+        greska = classRMSta.SerijskiSnimi_DT_ZagID(SB_STAIDs, dt, myTIP)
 
         ' A non-empty result is an error text and keeps the form open. An empty result closes it.
-        If Not String.IsNullOrEmpty(gkreza) Then
-            WarningMessage(gkreza)
+        If Not String.IsNullOrEmpty(greska) Then
+            WarningMessage(greska)
         Else
             Close()
         End If
