@@ -448,9 +448,9 @@ Public Class FakturePrintForm
                 ' Value 6 (vdfiksni 3) from a production store with the licence prints
                 ' RMFakturaUCD. popust, porez, poGaranciji and smallfont are not passed to it.
                 If vdfiksni = 3 AndAlso myVS = VrsteSkladista.ProizvodnoSkladiste AndAlso ImaLicencuLomPoslova() Then 'poziva izvjestaj Proizvodni nalog s uslugom
-                    Dim fakttcu As RMFakturaUCD = New RMFakturaUCD(myPodVD, aSortBy, myFazID, vdfiksni, memo, barkodovi, primalac, rokTrajanja, masa, dodatni, serni, MySortBy, pogrupama, neto, False, CStr(rgOznakaNaDokumentu.EditValue))
+                    Dim faktura As RMFakturaUCD = New RMFakturaUCD(myPodVD, aSortBy, myFazID, vdfiksni, memo, barkodovi, primalac, rokTrajanja, masa, dodatni, serni, MySortBy, pogrupama, neto, False, CStr(rgOznakaNaDokumentu.EditValue))
 
-                    Dim tool As ReportPrintTool = New ReportPrintTool(fakttcu, False)
+                    Dim tool As ReportPrintTool = New ReportPrintTool(faktura, False)
                     If myIsDirect = True Then
                         tool.Print()
                     Else
@@ -463,8 +463,8 @@ Public Class FakturePrintForm
                         tipZahtjeva = "3"
                     End If
                     ' 2017.10.18 dodato
-                    Dim fakttcu As RMFakturaJUR = New RMFakturaJUR(Nothing, myIsFaktureUsluga, myPodVD, aSortBy, myFazID, tipZahtjeva, memo, barkodovi, primalac, rokTrajanja, masa, dodatni, serni, MySortBy, pogrupama, neto, rgOznakaNaDokumentu.EditValue, popust, porez)
-                    Dim tool As ReportPrintTool = New ReportPrintTool(fakttcu, False)
+                    Dim faktura As RMFakturaJUR = New RMFakturaJUR(Nothing, myIsFaktureUsluga, myPodVD, aSortBy, myFazID, tipZahtjeva, memo, barkodovi, primalac, rokTrajanja, masa, dodatni, serni, MySortBy, pogrupama, neto, rgOznakaNaDokumentu.EditValue, popust, porez)
+                    Dim tool As ReportPrintTool = New ReportPrintTool(faktura, False)
                     If myIsDirect = True Then
                         tool.Print()
                     Else
@@ -472,8 +472,8 @@ Public Class FakturePrintForm
                         tool.PreviewRibbonForm.BringToFront()
                     End If
                 Else
-                    Dim fakttcu As RMFaktura = New RMFaktura(dsPrint, myIsFaktureUsluga, myPodVD, aSortBy, myFazID, vdfiksni, memo, barkodovi, primalac, rokTrajanja, masa, dodatni, serni, MySortBy, pogrupama, neto, rgOznakaNaDokumentu.EditValue, popust, porez, poGaranciji, myVD, smallfont, chkUgovorInfo.Checked, chkElektronskiPecat.Checked)
-                    Dim tool As ReportPrintTool = New ReportPrintTool(fakttcu, False)
+                    Dim faktura As RMFaktura = New RMFaktura(dsPrint, myIsFaktureUsluga, myPodVD, aSortBy, myFazID, vdfiksni, memo, barkodovi, primalac, rokTrajanja, masa, dodatni, serni, MySortBy, pogrupama, neto, rgOznakaNaDokumentu.EditValue, popust, porez, poGaranciji, myVD, smallfont, chkUgovorInfo.Checked, chkElektronskiPecat.Checked)
+                    Dim tool As ReportPrintTool = New ReportPrintTool(faktura, False)
                     If myIsDirect = True Then
                         tool.Print()
                     Else
@@ -698,8 +698,8 @@ Public Class FakturePrintForm
             Case 14
                 ' The catalog always opens a preview, even in direct mode. It is built from
                 ' myDTStavke rather than myFazID.
-                Dim fakttcu As RMKatalogReport = New RMKatalogReport(myDTStavke, "RMS_SIFRA", "RMS_VPC", "RMS_MPC", "", True, myBrojRacuna, 0, chkNeto.Checked, chkBarkodovi.Checked)
-                Dim tool As ReportPrintTool = New ReportPrintTool(fakttcu, False)
+                Dim katalog As RMKatalogReport = New RMKatalogReport(myDTStavke, "RMS_SIFRA", "RMS_VPC", "RMS_MPC", "", True, myBrojRacuna, 0, chkNeto.Checked, chkBarkodovi.Checked)
+                Dim tool As ReportPrintTool = New ReportPrintTool(katalog, False)
                 tool.ShowRibbonPreview()
                 tool.PreviewRibbonForm.BringToFront()
 
