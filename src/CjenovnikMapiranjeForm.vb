@@ -121,13 +121,13 @@ Public Class CjenovnikMapiranjeForm
                     Dim item As DataRow
 
                     For Each item In dt.Rows
-                        Dim TendName As String = item("TABLE_NAME").ToString()
+                        Dim sTableName As String = item("TABLE_NAME").ToString()
 
                         ' Excel sheet names come back with a trailing "$" and may contain spaces, so
                         ' they are bracketed.
-                        Dim oleXLcmd As New OleDbCommand("SELECT * FROM [" & TendName & "]", oleXL)
+                        Dim oleXLcmd As New OleDbCommand("SELECT * FROM [" & sTableName & "]", oleXL)
                         oleXLcmd.CommandType = CommandType.Text
-                        Dim dt2 As New DataTable(TendName)
+                        Dim dt2 As New DataTable(sTableName)
                         ' A new DataSet is made for every sheet, so after the loop retDS holds only
                         ' the last sheet the schema lists, and the column names below come from that
                         ' sheet.
@@ -283,12 +283,12 @@ Public Class CjenovnikMapiranjeForm
                 dtExcel = oleXL.GetOleDbSchemaTable(OleDbSchemaGuid.Tables, New Object() {Nothing, Nothing, Nothing, "TABLE"})
 
                 For Each dr In dtExcel.Rows
-                    Dim TendName As String = dr("TABLE_NAME").ToString()
+                    Dim sTableName As String = dr("TABLE_NAME").ToString()
 
-                    Dim oleXLcmd As New OleDbCommand("SELECT * FROM [" & TendName & "]", oleXL)
+                    Dim oleXLcmd As New OleDbCommand("SELECT * FROM [" & sTableName & "]", oleXL)
                     oleXLcmd.CommandType = CommandType.Text
 
-                    Dim dt2 As New DataTable(TendName)
+                    Dim dt2 As New DataTable(sTableName)
                     ' The DataSet is rebuilt per sheet just as when browsing, so the upload carries
                     ' the last sheet plus the pairs table, in that order.
                     retDS = New DataSet("DS")
