@@ -246,26 +246,26 @@ Public Class CRMMapa
     Private Sub PopulatelookupKomercijalista()
 
 
-        Dim ws25 As New CloudRMServisi6.CloudRMServisi6Client
-        ws25.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
-        ws25.ClientCredentials.UserName.Password = gAutoLoginPassword
-        ws25.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudRMServisi6"))
-        Dim data25 As New DataSet("Komercijala")
+        Dim ws6 As New CloudRMServisi6.CloudRMServisi6Client
+        ws6.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        ws6.ClientCredentials.UserName.Password = gAutoLoginPassword
+        ws6.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudRMServisi6"))
+        Dim dsKomercijalisti As New DataSet("Komercijala")
         Try
-            data25 = ws25.Mape_LookupKomercijalista(gFirmaGUID)
-            ws25.Close()
+            dsKomercijalisti = ws6.Mape_LookupKomercijalista(gFirmaGUID)
+            ws6.Close()
         Catch ex As Exception
-            ws25.Abort()
+            ws6.Abort()
             GlobalServiceMessage(Me.GetType().Name & "-" & System.Reflection.MethodInfo.GetCurrentMethod().Name, ex.ToString)
         End Try
 
-        ' If the service call failed, data25 is still the empty DataSet and the lookup stays
+        ' If the service call failed, dsKomercijalisti is still the empty DataSet and the lookup stays
         ' empty.
-        If data25.Tables.Count > 0 Then
+        If dsKomercijalisti.Tables.Count > 0 Then
             Dim somelookdelegate As New DataDelegat(AddressOf DisplayDataDelegatComboSkladista)
             ' The result has to be marshalled back with Invoke, because the lookup control may
             ' only be touched on the UI thread.
-            Me.Invoke(somelookdelegate, data25.Tables(0))
+            Me.Invoke(somelookdelegate, dsKomercijalisti.Tables(0))
         End If
 
 
@@ -290,10 +290,10 @@ Public Class CRMMapa
         Dim _klijenti As New List(Of CRMLista)
         Dim klijent As CRMLista
 
-        Dim Ws5 As New CloudRMServisi6.CloudRMServisi6Client
-        Ws5.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
-        Ws5.ClientCredentials.UserName.Password = gAutoLoginPassword
-        Ws5.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudRMServisi6"))
+        Dim ws6 As New CloudRMServisi6.CloudRMServisi6Client
+        ws6.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        ws6.ClientCredentials.UserName.Password = gAutoLoginPassword
+        ws6.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudRMServisi6"))
 
 
         Dim startDate As DateTime = DateAdd(DateInterval.Day, -7, Now)
@@ -309,10 +309,10 @@ Public Class CRMMapa
 
             ' If this call throws, dtPosjete is replaced by an empty "tacke" table, so the loop
             ' below runs over zero rows.
-            dtPosjete = Ws5.Mape_Tacke_komercijalista_Dani(gFirmaGUID, LookUpKomercijalisti.EditValue, startDate, stopDate).Tables(0)
-            Ws5.Close()
+            dtPosjete = ws6.Mape_Tacke_komercijalista_Dani(gFirmaGUID, LookUpKomercijalisti.EditValue, startDate, stopDate).Tables(0)
+            ws6.Close()
         Catch ex As Exception
-            Ws5.Abort()
+            ws6.Abort()
             dtPosjete = New DataTable("tacke")
             GlobalServiceMessage(Me.GetType().Name & "-" & System.Reflection.MethodInfo.GetCurrentMethod().Name, ex.ToString)
         End Try
@@ -545,10 +545,10 @@ Public Class CRMMapa
         Dim _klijenti As New List(Of CRMKretanje)
         Dim klijent As CRMKretanje
 
-        Dim Ws5 As New CloudRMServisi6.CloudRMServisi6Client
-        Ws5.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
-        Ws5.ClientCredentials.UserName.Password = gAutoLoginPassword
-        Ws5.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudRMServisi6"))
+        Dim ws6 As New CloudRMServisi6.CloudRMServisi6Client
+        ws6.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        ws6.ClientCredentials.UserName.Password = gAutoLoginPassword
+        ws6.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudRMServisi6"))
 
         Dim data_krt As New DataSet("Kretanje")
 
@@ -561,10 +561,10 @@ Public Class CRMMapa
             stopDate = CDate(deDodatuma.EditValue)
             startDate = New DateTime(Year(startDate), Month(startDate), DateAndTime.Day(startDate), 0, 0, 0)
             stopDate = New DateTime(Year(stopDate), Month(stopDate), DateAndTime.Day(stopDate), 23, 59, 59)
-            data_krt = Ws5.Mape_Tacke_User_Datum(gFirmaGUID, LookUpKomercijalisti.EditValue, startDate, stopDate)
-            Ws5.Close()
+            data_krt = ws6.Mape_Tacke_User_Datum(gFirmaGUID, LookUpKomercijalisti.EditValue, startDate, stopDate)
+            ws6.Close()
         Catch ex As Exception
-            Ws5.Abort()
+            ws6.Abort()
             GlobalServiceMessage(Me.GetType().Name & "-" & System.Reflection.MethodInfo.GetCurrentMethod().Name, ex.ToString)
         End Try
 
@@ -640,17 +640,17 @@ Public Class CRMMapa
         Dim _klijenti As New List(Of CRMPartneri)
         Dim klijent As CRMPartneri
 
-        Dim Ws5 As New CloudRMServisi6.CloudRMServisi6Client
-        Ws5.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
-        Ws5.ClientCredentials.UserName.Password = gAutoLoginPassword
-        Ws5.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudRMServisi6"))
+        Dim ws6 As New CloudRMServisi6.CloudRMServisi6Client
+        ws6.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        ws6.ClientCredentials.UserName.Password = gAutoLoginPassword
+        ws6.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudRMServisi6"))
 
         Dim data_partneri As New DataSet("PartneriDS")
         Try
-            data_partneri = Ws5.Mape_Pregled_Partnera(gFirmaGUID)
-            Ws5.Close()
+            data_partneri = ws6.Mape_Pregled_Partnera(gFirmaGUID)
+            ws6.Close()
         Catch ex As Exception
-            Ws5.Abort()
+            ws6.Abort()
             GlobalServiceMessage(Me.GetType().Name & "-" & System.Reflection.MethodInfo.GetCurrentMethod().Name, ex.ToString)
         End Try
 
