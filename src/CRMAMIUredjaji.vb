@@ -73,29 +73,29 @@ Public Class CRMAMIUredjaji
         End If
         Dim aView As ColumnView = CType(GCUredjaji.FocusedView, ColumnView)
         aView.BeginUpdate()
-        Dim rdof As Integer = -1
+        Dim rowHandle As Integer = -1
         Dim clmn As DevExpress.XtraGrid.Columns.GridColumn
         clmn = aView.Columns("AMI_ANDROIDID")
         Try
-            rdof = aView.LocateByValue(rdof, clmn, prosljedjeniAndroidID)
+            rowHandle = aView.LocateByValue(rowHandle, clmn, prosljedjeniAndroidID)
             ' A miss comes back as Integer.MinValue; it is folded to -1 so the check below has one
             ' not-found value.
-            If rdof = Integer.MinValue Then
-                rdof = -1
+            If rowHandle = Integer.MinValue Then
+                rowHandle = -1
             End If
         Catch ex As Exception
 
         End Try
         aView.EndUpdate()
 
-        If rdof = -1 Then
+        If rowHandle = -1 Then
             'Nije pronadjen android ID koji je prosljedjene formi za editovanje
         Else
             ' btnSnimi writes back to indexRow, so it must be set every time the editor is opened.
-            indexRow = rdof
-            txtAndroidID.Text = CStr(gvUredjaji.GetRowCellValue(rdof, colAMI_ANDROIDID))
-            txtNaziv.Text = NullToPrazno(gvUredjaji.GetRowCellValue(rdof, colAMI_NAZIV))
-            txtKorisnik.Text = NullToPrazno(gvUredjaji.GetRowCellValue(rdof, colAMI_KORISNIK))
+            indexRow = rowHandle
+            txtAndroidID.Text = CStr(gvUredjaji.GetRowCellValue(rowHandle, colAMI_ANDROIDID))
+            txtNaziv.Text = NullToPrazno(gvUredjaji.GetRowCellValue(rowHandle, colAMI_NAZIV))
+            txtKorisnik.Text = NullToPrazno(gvUredjaji.GetRowCellValue(rowHandle, colAMI_KORISNIK))
             gcUredjaj.Visible = True
             txtNaziv.Focus()
             txtNaziv.SelectAll()
