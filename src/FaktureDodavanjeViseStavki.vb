@@ -86,7 +86,7 @@ Public Class FaktureDodavanjeViseStavki
 				DR("SIFRA") = mySifra
 				DR("KOL") = myKol
                 ' A myVS of 2 takes SKC_CIJENASA; any other value takes SKC_CIJENABEZ.
-                If myVS = 2 Then
+                If myVS = VrsteSkladista.MaloprodajnoSkladiste Then
                     DR("CIJENA") = DirectCast(GV.DataSource, DataView)(x)("SKC_CIJENASA")
                 Else
                     DR("CIJENA") = DirectCast(GV.DataSource, DataView)(x)("SKC_CIJENABEZ")
