@@ -26,11 +26,11 @@ Namespace CloudRMServisi
         '''</summary>
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
         Public Function BeginRM_Lista_Partnera(ByVal FirmaID As String, ByVal xNiz As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
-            ' FirmaID and xNiz are copied into a new ServisiRequest2 as given. Nothing is passed
-            ' on as Nothing, because CType from String to String converts nothing.
+            ' FirmaID and xNiz are copied into a new ServisiRequest2 as given, so Nothing is passed
+            ' on as Nothing.
             Dim inValue As LineWin.CloudRMServisi.ServisiRequest2 = New LineWin.CloudRMServisi.ServisiRequest2()
-            inValue.FirmaID = CType(FirmaID, String)
-            inValue.xNiz = CType(xNiz, String)
+            inValue.FirmaID = FirmaID
+            inValue.xNiz = xNiz
             ' The cast to ICloudRMServisi dispatches to the request overload above. Both the
             ' request form and this parameter form therefore reach the channel through the same
             ' member.
@@ -56,8 +56,8 @@ Namespace CloudRMServisi
             ' If this line throws, sOdgovor is never assigned, and the caller's ByRef variable
             ' keeps whatever it held before the call.
             Dim retVal As LineWin.CloudRMServisi.ServisiResponseDT = CType(Me,LineWin.CloudRMServisi.ICloudRMServisi).EndRM_Lista_Partnera(result)
-            sOdgovor = CType(retVal.sOdgovor, String)
-            Return CType(retVal.XDT,System.Data.DataTable)
+            sOdgovor = retVal.sOdgovor
+            Return retVal.XDT
         End Function
         
         ''' <summary>
@@ -143,11 +143,11 @@ Namespace CloudRMServisi
         ''' </summary>
         Public Function RM_Lista_Primalaca(ByVal FirmaID As String, ByVal xNiz As String, <System.Runtime.InteropServices.Out()> ByRef sOdgovor As String) As System.Data.DataTable
             Dim request As LineWin.CloudRMServisi.ServisiRequest2 = New LineWin.CloudRMServisi.ServisiRequest2()
-            request.FirmaID = CType(FirmaID, String)
-            request.xNiz = CType(xNiz, String)
+            request.FirmaID = FirmaID
+            request.xNiz = xNiz
             Dim retVal As LineWin.CloudRMServisi.ServisiResponseDT = CType(Me,LineWin.CloudRMServisi.ICloudRMServisi).RM_Lista_Primalaca(request)
-            sOdgovor = CType(retVal.sOdgovor, String)
-            Return CType(retVal.XDT,System.Data.DataTable)
+            sOdgovor = retVal.sOdgovor
+            Return retVal.XDT
         End Function
         
         '''<summary>
@@ -168,8 +168,8 @@ Namespace CloudRMServisi
             ' Builds the same ServisiRequest2 shape as the list of partners; only the operation
             ' that receives it differs.
             Dim inValue As LineWin.CloudRMServisi.ServisiRequest2 = New LineWin.CloudRMServisi.ServisiRequest2()
-            inValue.FirmaID = CType(FirmaID, String)
-            inValue.xNiz = CType(xNiz, String)
+            inValue.FirmaID = FirmaID
+            inValue.xNiz = xNiz
             Return CType(Me,LineWin.CloudRMServisi.ICloudRMServisi).BeginRM_Lista_Primalaca(inValue, callback, asyncState)
         End Function
         
@@ -189,8 +189,8 @@ Namespace CloudRMServisi
         Public Function EndRM_Lista_Primalaca(ByVal result As System.IAsyncResult, <System.Runtime.InteropServices.Out()> ByRef sOdgovor As String) As System.Data.DataTable
             ' If this line throws, sOdgovor is left unassigned by this method.
             Dim retVal As LineWin.CloudRMServisi.ServisiResponseDT = CType(Me,LineWin.CloudRMServisi.ICloudRMServisi).EndRM_Lista_Primalaca(result)
-            sOdgovor = CType(retVal.sOdgovor, String)
-            Return CType(retVal.XDT,System.Data.DataTable)
+            sOdgovor = retVal.sOdgovor
+            Return retVal.XDT
         End Function
         
         ''' <summary>
@@ -262,11 +262,11 @@ Namespace CloudRMServisi
         ''' </summary>
         Public Function PopulateGridRNServisaZaServise(ByVal FirmaID As String, ByVal xNiz As String, <System.Runtime.InteropServices.Out()> ByRef sOdgovor As String) As System.Data.DataTable
             Dim request As LineWin.CloudRMServisi.ServisiRequest2 = New LineWin.CloudRMServisi.ServisiRequest2()
-            request.FirmaID = CType(FirmaID, String)
-            request.xNiz = CType(xNiz, String)
+            request.FirmaID = FirmaID
+            request.xNiz = xNiz
             Dim retVal As LineWin.CloudRMServisi.ServisiResponseDT = CType(Me,LineWin.CloudRMServisi.ICloudRMServisi).PopulateGridRNServisaZaServise(request)
-            sOdgovor = CType(retVal.sOdgovor, String)
-            Return CType(retVal.XDT,System.Data.DataTable)
+            sOdgovor = retVal.sOdgovor
+            Return retVal.XDT
         End Function
         
         '''<summary>
@@ -285,8 +285,8 @@ Namespace CloudRMServisi
         Public Function BeginPopulateGridRNServisaZaServise(ByVal FirmaID As String, ByVal xNiz As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
             ' FirmaID and xNiz are copied as given into the request.
             Dim inValue As LineWin.CloudRMServisi.ServisiRequest2 = New LineWin.CloudRMServisi.ServisiRequest2()
-            inValue.FirmaID = CType(FirmaID, String)
-            inValue.xNiz = CType(xNiz, String)
+            inValue.FirmaID = FirmaID
+            inValue.xNiz = xNiz
             Return CType(Me,LineWin.CloudRMServisi.ICloudRMServisi).BeginPopulateGridRNServisaZaServise(inValue, callback, asyncState)
         End Function
         
@@ -306,8 +306,8 @@ Namespace CloudRMServisi
         Public Function EndPopulateGridRNServisaZaServise(ByVal result As System.IAsyncResult, <System.Runtime.InteropServices.Out()> ByRef sOdgovor As String) As System.Data.DataTable
             ' A throw here leaves sOdgovor unassigned by this method.
             Dim retVal As LineWin.CloudRMServisi.ServisiResponseDT = CType(Me,LineWin.CloudRMServisi.ICloudRMServisi).EndPopulateGridRNServisaZaServise(result)
-            sOdgovor = CType(retVal.sOdgovor, String)
-            Return CType(retVal.XDT,System.Data.DataTable)
+            sOdgovor = retVal.sOdgovor
+            Return retVal.XDT
         End Function
         
         ''' <summary>
@@ -376,11 +376,11 @@ Namespace CloudRMServisi
         ''' </summary>
         Public Function PopulateGridRNZaServise(ByVal FirmaID As String, ByVal xNiz As String, <System.Runtime.InteropServices.Out()> ByRef sOdgovor As String) As System.Data.DataTable
             Dim request As LineWin.CloudRMServisi.ServisiRequest2 = New LineWin.CloudRMServisi.ServisiRequest2()
-            request.FirmaID = CType(FirmaID, String)
-            request.xNiz = CType(xNiz, String)
+            request.FirmaID = FirmaID
+            request.xNiz = xNiz
             Dim retVal As LineWin.CloudRMServisi.ServisiResponseDT = CType(Me,LineWin.CloudRMServisi.ICloudRMServisi).PopulateGridRNZaServise(request)
-            sOdgovor = CType(retVal.sOdgovor, String)
-            Return CType(retVal.XDT,System.Data.DataTable)
+            sOdgovor = retVal.sOdgovor
+            Return retVal.XDT
         End Function
         
         '''<summary>
@@ -399,8 +399,8 @@ Namespace CloudRMServisi
         Public Function BeginPopulateGridRNZaServise(ByVal FirmaID As String, ByVal xNiz As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
             ' Request fields are copied unchanged.
             Dim inValue As LineWin.CloudRMServisi.ServisiRequest2 = New LineWin.CloudRMServisi.ServisiRequest2()
-            inValue.FirmaID = CType(FirmaID, String)
-            inValue.xNiz = CType(xNiz, String)
+            inValue.FirmaID = FirmaID
+            inValue.xNiz = xNiz
             Return CType(Me,LineWin.CloudRMServisi.ICloudRMServisi).BeginPopulateGridRNZaServise(inValue, callback, asyncState)
         End Function
         
@@ -420,8 +420,8 @@ Namespace CloudRMServisi
         Public Function EndPopulateGridRNZaServise(ByVal result As System.IAsyncResult, <System.Runtime.InteropServices.Out()> ByRef sOdgovor As String) As System.Data.DataTable
             ' If this throws, sOdgovor stays as the caller left it.
             Dim retVal As LineWin.CloudRMServisi.ServisiResponseDT = CType(Me,LineWin.CloudRMServisi.ICloudRMServisi).EndPopulateGridRNZaServise(result)
-            sOdgovor = CType(retVal.sOdgovor, String)
-            Return CType(retVal.XDT,System.Data.DataTable)
+            sOdgovor = retVal.sOdgovor
+            Return retVal.XDT
         End Function
         
         ''' <summary>
@@ -490,11 +490,11 @@ Namespace CloudRMServisi
         ''' </summary>
         Public Function PopulateGridRNZaVozila(ByVal FirmaID As String, ByVal xNiz As String, <System.Runtime.InteropServices.Out()> ByRef sOdgovor As String) As System.Data.DataTable
             Dim request As LineWin.CloudRMServisi.ServisiRequest2 = New LineWin.CloudRMServisi.ServisiRequest2()
-            request.FirmaID = CType(FirmaID, String)
-            request.xNiz = CType(xNiz, String)
+            request.FirmaID = FirmaID
+            request.xNiz = xNiz
             Dim retVal As LineWin.CloudRMServisi.ServisiResponseDT = CType(Me,LineWin.CloudRMServisi.ICloudRMServisi).PopulateGridRNZaVozila(request)
-            sOdgovor = CType(retVal.sOdgovor, String)
-            Return CType(retVal.XDT,System.Data.DataTable)
+            sOdgovor = retVal.sOdgovor
+            Return retVal.XDT
         End Function
         
         '''<summary>
@@ -513,8 +513,8 @@ Namespace CloudRMServisi
         Public Function BeginPopulateGridRNZaVozila(ByVal FirmaID As String, ByVal xNiz As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
             ' FirmaID and xNiz are copied as given.
             Dim inValue As LineWin.CloudRMServisi.ServisiRequest2 = New LineWin.CloudRMServisi.ServisiRequest2()
-            inValue.FirmaID = CType(FirmaID, String)
-            inValue.xNiz = CType(xNiz, String)
+            inValue.FirmaID = FirmaID
+            inValue.xNiz = xNiz
             Return CType(Me,LineWin.CloudRMServisi.ICloudRMServisi).BeginPopulateGridRNZaVozila(inValue, callback, asyncState)
         End Function
         
@@ -534,8 +534,8 @@ Namespace CloudRMServisi
         Public Function EndPopulateGridRNZaVozila(ByVal result As System.IAsyncResult, <System.Runtime.InteropServices.Out()> ByRef sOdgovor As String) As System.Data.DataTable
             ' A throw here leaves sOdgovor unassigned by this method.
             Dim retVal As LineWin.CloudRMServisi.ServisiResponseDT = CType(Me,LineWin.CloudRMServisi.ICloudRMServisi).EndPopulateGridRNZaVozila(result)
-            sOdgovor = CType(retVal.sOdgovor, String)
-            Return CType(retVal.XDT,System.Data.DataTable)
+            sOdgovor = retVal.sOdgovor
+            Return retVal.XDT
         End Function
         
         ''' <summary>
@@ -608,32 +608,32 @@ Namespace CloudRMServisi
         ''' </summary>
         Public Function Prijenosnice_DonosNedostajucihKolicina(ByVal FirmaID As String, ByVal ZagID1 As Integer, ByVal ZagID2 As Integer, ByVal SkladID1 As Short, ByVal SkladID2 As Short, ByVal VS1 As Short, ByVal VS2 As Short, ByVal Datum As Date, ByVal xGNC As Short, ByVal xGK As Short, ByVal xGz As Short, ByVal NacinCijena As Short, ByVal Jezik As String, ByVal DTPolazno As System.Data.DataTable, ByVal NastaloOdZag As Integer, <System.Runtime.InteropServices.Out()> ByRef odgovor As Integer) As String
             Dim request As LineWin.CloudRMServisi.PrijenosniceRequest = New LineWin.CloudRMServisi.PrijenosniceRequest()
-            request.FirmaID = CType(FirmaID, String)
-            request.ZagID1 = CType(ZagID1, Integer)
-            request.ZagID2 = CType(ZagID2, Integer)
-            request.SkladID1 = CType(SkladID1, Short)
-            request.SkladID2 = CType(SkladID2, Short)
-            request.VS1 = CType(VS1, Short)
-            request.VS2 = CType(VS2, Short)
+            request.FirmaID = FirmaID
+            request.ZagID1 = ZagID1
+            request.ZagID2 = ZagID2
+            request.SkladID1 = SkladID1
+            request.SkladID2 = SkladID2
+            request.VS1 = VS1
+            request.VS2 = VS2
             ' Datum is serialized with its DateTimeKind. A Local value is written with its offset
             ' and an Unspecified one without, so the same clock time can be read differently by
             ' the service.
-            request.Datum = CType(Datum, Date)
-            request.xGNC = CType(xGNC, Short)
-            request.xGK = CType(xGK, Short)
-            request.xGz = CType(xGz, Short)
-            request.NacinCijena = CType(NacinCijena, Short)
-            request.Jezik = CType(Jezik, String)
+            request.Datum = Datum
+            request.xGNC = xGNC
+            request.xGK = xGK
+            request.xGz = xGz
+            request.NacinCijena = NacinCijena
+            request.Jezik = Jezik
             ' DTPolazno is serialized into the message. A DataTable whose TableName is empty
             ' cannot be serialized, so such a call fails on the client before anything is sent.
-            request.DTPolazno = CType(DTPolazno,System.Data.DataTable)
-            request.NastaloOdZag = CType(NastaloOdZag, Integer)
+            request.DTPolazno = DTPolazno
+            request.NastaloOdZag = NastaloOdZag
             Dim retVal As LineWin.CloudRMServisi.ServisiResponse = CType(Me,LineWin.CloudRMServisi.ICloudRMServisi).Prijenosnice_DonosNedostajucihKolicina(request)
             ' odgovor is assigned only when the call returns normally; a fault leaves the caller's
             ' variable unchanged.
-            odgovor = CType(retVal.odgovor, Integer)
+            odgovor = retVal.odgovor
             ' The message text comes from the SMessgae member of the response.
-            Return CType(retVal.SMessgae,String)
+            Return retVal.SMessgae
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -648,21 +648,21 @@ Namespace CloudRMServisi
             ' object the caller passed in, so the caller should not change it until the request
             ' has been sent.
             Dim inValue As LineWin.CloudRMServisi.PrijenosniceRequest = New LineWin.CloudRMServisi.PrijenosniceRequest()
-            inValue.FirmaID = CType(FirmaID, String)
-            inValue.ZagID1 = CType(ZagID1, Integer)
-            inValue.ZagID2 = CType(ZagID2, Integer)
-            inValue.SkladID1 = CType(SkladID1, Short)
-            inValue.SkladID2 = CType(SkladID2, Short)
-            inValue.VS1 = CType(VS1, Short)
-            inValue.VS2 = CType(VS2, Short)
-            inValue.Datum = CType(Datum, Date)
-            inValue.xGNC = CType(xGNC, Short)
-            inValue.xGK = CType(xGK, Short)
-            inValue.xGz = CType(xGz, Short)
-            inValue.NacinCijena = CType(NacinCijena, Short)
-            inValue.Jezik = CType(Jezik, String)
-            inValue.DTPolazno = CType(DTPolazno,System.Data.DataTable)
-            inValue.NastaloOdZag = CType(NastaloOdZag, Integer)
+            inValue.FirmaID = FirmaID
+            inValue.ZagID1 = ZagID1
+            inValue.ZagID2 = ZagID2
+            inValue.SkladID1 = SkladID1
+            inValue.SkladID2 = SkladID2
+            inValue.VS1 = VS1
+            inValue.VS2 = VS2
+            inValue.Datum = Datum
+            inValue.xGNC = xGNC
+            inValue.xGK = xGK
+            inValue.xGz = xGz
+            inValue.NacinCijena = NacinCijena
+            inValue.Jezik = Jezik
+            inValue.DTPolazno = DTPolazno
+            inValue.NastaloOdZag = NastaloOdZag
             Return CType(Me,LineWin.CloudRMServisi.ICloudRMServisi).BeginPrijenosnice_DonosNedostajucihKolicina(inValue, callback, asyncState)
         End Function
         
@@ -676,8 +676,8 @@ Namespace CloudRMServisi
         Public Function EndPrijenosnice_DonosNedostajucihKolicina(ByVal result As System.IAsyncResult, <System.Runtime.InteropServices.Out()> ByRef odgovor As Integer) As String
             ' If this throws, odgovor is not assigned by this method.
             Dim retVal As LineWin.CloudRMServisi.ServisiResponse = CType(Me,LineWin.CloudRMServisi.ICloudRMServisi).EndPrijenosnice_DonosNedostajucihKolicina(result)
-            odgovor = CType(retVal.odgovor, Integer)
-            Return CType(retVal.SMessgae,String)
+            odgovor = retVal.odgovor
+            Return retVal.SMessgae
         End Function
         
         ''' <summary>
