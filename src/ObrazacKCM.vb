@@ -59,7 +59,7 @@ Partial Public Class ObrazacKCM
                 Return
             End Try
         Else
-            myDS = CType(sourceDS, DataSet)
+            myDS = sourceDS
         End If
 
         lblDatum.Text = LR(261)
