@@ -268,8 +268,7 @@ Public Class LyonessManagementForm
     ''' </summary>
     Friend Function OcistiNaziv(ulaz As String) As String
         Dim str As String = ulaz.Replace("/", "")
-        Dim str1 As String = str.Replace("_", "")
-        Return str1
+        Return str.Replace("_", "")
     End Function
 
     Private Function XMLDatumVrijeme(Datum As Date, saCrticama As Boolean) As String
