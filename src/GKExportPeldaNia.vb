@@ -70,10 +70,8 @@ Public Class GKExportPeldaNia
     ''' Zero-pads month and day, e.g. 2024-03-05 gives 20240305.
     ''' </summary>
     Private Function PripremiFileNameDatum(ByVal Datum As Date) As String
-        Dim retVal As String = ""
         Dim nGodina As String = Year(Datum), nMjesec As String = Month(Datum).ToString.PadLeft(2, "0"), nDan As String = DateAndTime.Day(Datum).ToString.PadLeft(2, "0")
-        retVal = nGodina & nMjesec & nDan
-        Return retVal
+        Return nGodina & nMjesec & nDan
     End Function
 
     Private Sub Postings()
