@@ -19,16 +19,16 @@ Public Class GKBlagIzvjestaj
         Dim DS As New DataSet
         Dim GreskaBL As String = ""
 
-        Dim MELSARO As New CloudGK.CloudGKClient
-        MELSARO.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
-        MELSARO.ClientCredentials.UserName.Password = gAutoLoginPassword
-        MELSARO.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudGK"))
+        Dim reportClient As New CloudGK.CloudGKClient
+        reportClient.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        reportClient.ClientCredentials.UserName.Password = gAutoLoginPassword
+        reportClient.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudGK"))
 
         Try
-            DS = MELSARO.Report_BlagajnickiIzvjestaj(gFirmaGUID, VN, NALOG, DATNALOG, bProtu)
-            MELSARO.Close()
+            DS = reportClient.Report_BlagajnickiIzvjestaj(gFirmaGUID, VN, NALOG, DATNALOG, bProtu)
+            reportClient.Close()
         Catch ex As Exception
-            MELSARO.Abort()
+            reportClient.Abort()
             GreskaBL = ex.ToString
         End Try
 
