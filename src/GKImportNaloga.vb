@@ -45,8 +45,8 @@ Public Class GKImportNaloga
         LookUpVN.Properties.DataSource = classVrsteNaloga.PopulateLookUpVN(bSamoAktivne, False)
         LookUpVN.Properties.ValueMember = "VM"
         LookUpVN.Properties.DisplayMember = "DM"
-        Dim loukol As New DevExpress.XtraEditors.Controls.LookUpColumnInfo("DM", LR(489, -1), 200)
-        LookUpVN.Properties.Columns.Add(loukol)
+        Dim kolonaDM As New DevExpress.XtraEditors.Controls.LookUpColumnInfo("DM", LR(489, -1), 200)
+        LookUpVN.Properties.Columns.Add(kolonaDM)
     End Sub
     Private Sub btnIzlaz_Click(sender As Object, e As EventArgs) Handles btnIzlaz.Click
         Me.Close()
