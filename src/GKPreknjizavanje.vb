@@ -285,8 +285,8 @@ Public Class GKPreknjizavanje
         Me.cboOpcije.Properties.DisplayMember = "Naziv"
         Me.cboOpcije.Properties.ValueMember = "ID"
 
-        Dim ZIII As New DevExpress.XtraEditors.Controls.LookUpColumnInfo("Naziv", "Naziv", 60)
-        Me.cboOpcije.Properties.Columns.Add(ZIII)
+        Dim kolonaNaziv As New DevExpress.XtraEditors.Controls.LookUpColumnInfo("Naziv", "Naziv", 60)
+        Me.cboOpcije.Properties.Columns.Add(kolonaNaziv)
 
     End Sub
     Private Sub cboOpcije_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboOpcije.EditValueChanged
