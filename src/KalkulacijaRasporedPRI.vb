@@ -260,9 +260,9 @@ Public Class KalkulacijaRasporedPRI
 
                     Dim iii As Integer = 0
                     For iii = 0 To dtStanja.Rows.Count - 1
-                        Dim drxxx As DataRow = classSklad.cacheSklad.Rows.Find(dtStanja.Rows(iii)("SKLADISTE"))
-                        If drxxx IsNot Nothing Then
-                            dtStanja.Rows(iii)("SKLADISTENAZIV") = drxxx("SKL_NAZIV")
+                        Dim drSklad As DataRow = classSklad.cacheSklad.Rows.Find(dtStanja.Rows(iii)("SKLADISTE"))
+                        If drSklad IsNot Nothing Then
+                            dtStanja.Rows(iii)("SKLADISTENAZIV") = drSklad("SKL_NAZIV")
                         End If
                         dtStanja.Rows(iii)("PRENOS") = FMDec(0, gK)
                     Next
@@ -325,8 +325,8 @@ Public Class KalkulacijaRasporedPRI
 
                     ' Removes the source warehouse so it cannot be chosen as a transfer target.
                     ' This must come after the fill loop, which would otherwise add its rows back.
-                    Dim drsSardze As DataRow() = dtStanja.Select("SKLADISTE=" & Me.myPolaznoSklad)
-                    For Each ds As DataRow In drsSardze
+                    Dim drsPolaznog As DataRow() = dtStanja.Select("SKLADISTE=" & Me.myPolaznoSklad)
+                    For Each ds As DataRow In drsPolaznog
                         ds.Delete()
                     Next
                     dtStanja.AcceptChanges()
