@@ -72,12 +72,12 @@ Public Class HotelZurnalKnjizi
     End Sub
 
     Private Sub txtBrojNaloga_Validated(sender As Object, e As EventArgs) Handles txtBrojNaloga.Validated
-        Dim zzz As DevExpress.XtraEditors.TextEdit = CType(sender, DevExpress.XtraEditors.TextEdit)
+        Dim brojNalogaEdit As DevExpress.XtraEditors.TextEdit = CType(sender, DevExpress.XtraEditors.TextEdit)
 
-        If Not String.IsNullOrEmpty(zzz.Text) Then
+        If Not String.IsNullOrEmpty(brojNalogaEdit.Text) Then
             ' The date is only re-suggested when the number differs from its value on entering the
             ' field.
-            If oldBrojNaloga <> zzz.Text Then
+            If oldBrojNaloga <> brojNalogaEdit.Text Then
                 Me.PredloziDatumNaloga()
             End If
         End If
