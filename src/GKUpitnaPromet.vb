@@ -86,18 +86,18 @@ Public Class GKUpitnaPromet
 
         ' EditValue is used as an index into Items. This only works while each item's value equals
         ' its position, so items may be removed only from the end.
-        Dim myHela As String = RadioGroup1.Properties.Items(RadioGroup1.EditValue).Description
-        myHela = myHela & " - " & RadioGroup2.Properties.Items(RadioGroup2.EditValue).Description
+        Dim mySubTitle As String = RadioGroup1.Properties.Items(RadioGroup1.EditValue).Description
+        mySubTitle = mySubTitle & " - " & RadioGroup2.Properties.Items(RadioGroup2.EditValue).Description
 
         ' Only "balance on date" (value 2) adds the date to the report heading.
         If RadioGroup2.EditValue = CShort(2) Then
-            myHela = myHela & " " & deDodatuma.Text
+            mySubTitle = mySubTitle & " " & deDodatuma.Text
         End If
 
         Dim report As DevExpress.XtraReports.UI.XtraReport = Nothing
         Select Case myPosiljalac
             Case 0
-                report = New PrometReport("PrometKonta", RadioGroup1.EditValue, RadioGroup2.EditValue, myHela, deDodatuma.EditValue)
+                report = New PrometReport("PrometKonta", RadioGroup1.EditValue, RadioGroup2.EditValue, mySubTitle, deDodatuma.EditValue)
             Case 1
                 Dim myGrupa As Integer = RadioGroup1.EditValue
                 If chkPoNazivuSort.Checked Then
@@ -110,7 +110,7 @@ Public Class GKUpitnaPromet
                         myGrupa = myGrupa + 16
                     End If
                 End If
-                report = New PrometReport("PrometKupci", myGrupa, RadioGroup2.EditValue, myHela, deDodatuma.EditValue)
+                report = New PrometReport("PrometKupci", myGrupa, RadioGroup2.EditValue, mySubTitle, deDodatuma.EditValue)
             Case 2
                 Dim myGrupa As Integer = RadioGroup1.EditValue
                 If chkPoNazivuSort.Checked Then
@@ -120,7 +120,7 @@ Public Class GKUpitnaPromet
                         myGrupa = myGrupa + 16
                     End If
                 End If
-                report = New PrometReport("PrometDobavljaci", myGrupa, RadioGroup2.EditValue, myHela, deDodatuma.EditValue)
+                report = New PrometReport("PrometDobavljaci", myGrupa, RadioGroup2.EditValue, mySubTitle, deDodatuma.EditValue)
             Case 3
                 Dim myGrupa As Integer = RadioGroup1.EditValue
                 If chkPoNazivuSort.Checked Then
@@ -130,11 +130,11 @@ Public Class GKUpitnaPromet
                         myGrupa = myGrupa + 16
                     End If
                 End If
-                report = New PrometReport("PrometOstali", myGrupa, RadioGroup2.EditValue, myHela, deDodatuma.EditValue)
+                report = New PrometReport("PrometOstali", myGrupa, RadioGroup2.EditValue, mySubTitle, deDodatuma.EditValue)
             Case Else
                 ' Any other sender falls back to the account report. Resursi then removes no items
                 ' for it.
-                report = New PrometReport("PrometKonta", RadioGroup1.EditValue, RadioGroup2.EditValue, myHela, deDodatuma.EditValue)
+                report = New PrometReport("PrometKonta", RadioGroup1.EditValue, RadioGroup2.EditValue, mySubTitle, deDodatuma.EditValue)
         End Select
 
         Dim printTool As New DevExpress.XtraReports.UI.ReportPrintTool(report, False)
