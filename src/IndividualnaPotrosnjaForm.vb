@@ -724,8 +724,8 @@ Public Class IndividualnaPotrosnjaForm
     Private Sub Printaj()
 
         Dim PageSubHeader As String
-        Dim Ome As String = "EDI - " & GetFirma.FirmaIme
-        Dim Kux As String = ""
+        Dim ZaglavljeLijevo As String = "EDI - " & GetFirma.FirmaIme
+        Dim ZaglavljeDesno As String = ""
         Dim Copyright As String = My.Application.Info.Copyright
         Dim Desno As String = "[Page # of Pages #]"
         Dim Podnozje As String = GetUser.Ime & " " & Strings.Left(GetUser.Prezime, 1) & ". "
@@ -748,7 +748,7 @@ Public Class IndividualnaPotrosnjaForm
         PgHF.Header.Content.Clear()
         PgHF.Footer.Content.Clear()
 
-        PgHF.Header.Content.AddRange(New String() {Ome, PageSubHeader, Kux})
+        PgHF.Header.Content.AddRange(New String() {ZaglavljeLijevo, PageSubHeader, ZaglavljeDesno})
         PgHF.Footer.Content.AddRange(New String() {Copyright, Desno, Podnozje})
 
         ' PrintableComponentLink1 prints GCStavke, so the output follows the grid's current filter
