@@ -4,8 +4,7 @@ Public Class PrometReport
 
     ''' <summary>
     ''' Its values are the second argument to GKPrometSvega: Kupci=0, Dobavljaci=1, Ostali=2,
-    ''' Konta=3. The first two cases pass 0 and 1 as literals, so those literals must stay in step
-    ''' with this order.
+    ''' Konta=3.
     ''' </summary>
     Private Enum MojaVrsta
         Kupci = 0
@@ -34,7 +33,7 @@ Public Class PrometReport
         Select Case ReportName
             Case "PrometKupci"
                 Try
-                    MyData = service.GKPrometSvega(gFirmaGUID, 0, iPeriod, iSort, StanjeNaDan, stErrorBL)
+                    MyData = service.GKPrometSvega(gFirmaGUID, MojaVrsta.Kupci, iPeriod, iSort, StanjeNaDan, stErrorBL)
                     If Not String.IsNullOrWhiteSpace(stErrorBL) Then
                         WarningMessage(stErrorBL)
                     End If
@@ -57,7 +56,7 @@ Public Class PrometReport
 
             Case "PrometDobavljaci"
                 Try
-                    MyData = service.GKPrometSvega(gFirmaGUID, 1, iPeriod, iSort, StanjeNaDan, stErrorBL)
+                    MyData = service.GKPrometSvega(gFirmaGUID, MojaVrsta.Dobavljaci, iPeriod, iSort, StanjeNaDan, stErrorBL)
                     If Not String.IsNullOrWhiteSpace(stErrorBL) Then
                         WarningMessage(stErrorBL)
                     End If
