@@ -719,7 +719,7 @@ Public Class FrontDeskForm
     Dim MySobaID As String = ""
     Dim MyFirmaID As String = ""
     Dim MyGrupaID As String = ""
-    Dim cBtnNewian As DevExpress.Utils.Menu.DXMenuItem
+    Dim menuItem As DevExpress.Utils.Menu.DXMenuItem
 
     Dim myUnassignedTF As Boolean = ceSaUnassigned.Checked
 
@@ -736,10 +736,10 @@ Public Class FrontDeskForm
       e.Menu.GetMenuItemById(SchedulerMenuItemId.NewAppointment).Caption = LR(547, -1)
 
       ' Add menu item
-      cBtnNewian = New DevExpress.Utils.Menu.DXMenuItem(LR(1752, -1), New EventHandler(AddressOf OnNoviBoravak))
+      menuItem = New DevExpress.Utils.Menu.DXMenuItem(LR(1752, -1), New EventHandler(AddressOf OnNoviBoravak))
       ' Image indexes follow the key order set in the designer for imlSmall.
-      cBtnNewian.Image = imlSmall.Images.Item(1)
-      CType(e.Menu, DevExpress.Utils.Menu.DXSubMenuItem).Items.Add(cBtnNewian)
+      menuItem.Image = imlSmall.Images.Item(1)
+      CType(e.Menu, DevExpress.Utils.Menu.DXSubMenuItem).Items.Add(menuItem)
     End If
 
 		If e.Menu.Id = SchedulerMenuItemId.AppointmentMenu Then
@@ -774,70 +774,70 @@ Public Class FrontDeskForm
 
 				'1
 				If MyStatusStavkeID <= 2 Then
-					cBtnNewian = New DevExpress.Utils.Menu.DXMenuItem(LR(1667, -1), New EventHandler(AddressOf OnPromjenaSobeClick))
-					cBtnNewian.Image = imlSmall.Images.Item(1)
-					CType(e.Menu, DevExpress.Utils.Menu.DXSubMenuItem).Items.Add(cBtnNewian)
+					menuItem = New DevExpress.Utils.Menu.DXMenuItem(LR(1667, -1), New EventHandler(AddressOf OnPromjenaSobeClick))
+					menuItem.Image = imlSmall.Images.Item(1)
+					CType(e.Menu, DevExpress.Utils.Menu.DXSubMenuItem).Items.Add(menuItem)
 				End If
 
 				'2
 				If MyStatusStavkeID = 2 Then
-					cBtnNewian = New DevExpress.Utils.Menu.DXMenuItem(LR(1253, -1) & " " & LR(203, -1), New EventHandler(AddressOf OnCheckoutGost))
-					cBtnNewian.BeginGroup = True
-					cBtnNewian.Image = imlSmall.Images.Item(5) 'blue
-					CType(e.Menu, DevExpress.Utils.Menu.DXSubMenuItem).Items.Add(cBtnNewian)
+					menuItem = New DevExpress.Utils.Menu.DXMenuItem(LR(1253, -1) & " " & LR(203, -1), New EventHandler(AddressOf OnCheckoutGost))
+					menuItem.BeginGroup = True
+					menuItem.Image = imlSmall.Images.Item(5) 'blue
+					CType(e.Menu, DevExpress.Utils.Menu.DXSubMenuItem).Items.Add(menuItem)
 				End If
 
 				'3
 				If MyStatusStavkeID = 2 And MySobaID <> "" Then
-					cBtnNewian = New DevExpress.Utils.Menu.DXMenuItem(LR(1253, -1) & " " & LR(197, -1), New EventHandler(AddressOf OnCheckoutSoba))
-					cBtnNewian.Image = imlSmall.Images.Item(6) 'green
-					CType(e.Menu, DevExpress.Utils.Menu.DXSubMenuItem).Items.Add(cBtnNewian)
+					menuItem = New DevExpress.Utils.Menu.DXMenuItem(LR(1253, -1) & " " & LR(197, -1), New EventHandler(AddressOf OnCheckoutSoba))
+					menuItem.Image = imlSmall.Images.Item(6) 'green
+					CType(e.Menu, DevExpress.Utils.Menu.DXSubMenuItem).Items.Add(menuItem)
 				End If
 
 				'4
 				If MyStatusStavkeID = 2 And MyFirmaID <> "" Then
-					cBtnNewian = New DevExpress.Utils.Menu.DXMenuItem(LR(1253, -1) & " " & "Firma", New EventHandler(AddressOf OnCheckoutFirma))
-					cBtnNewian.Image = imlSmall.Images.Item(7) 'red
-					CType(e.Menu, DevExpress.Utils.Menu.DXSubMenuItem).Items.Add(cBtnNewian)
+					menuItem = New DevExpress.Utils.Menu.DXMenuItem(LR(1253, -1) & " " & "Firma", New EventHandler(AddressOf OnCheckoutFirma))
+					menuItem.Image = imlSmall.Images.Item(7) 'red
+					CType(e.Menu, DevExpress.Utils.Menu.DXSubMenuItem).Items.Add(menuItem)
 				End If
 
 				'5
 				If MyStatusStavkeID = 2 And MyGrupaID <> "" And MyGrupaID <> "0" Then
-					cBtnNewian = New DevExpress.Utils.Menu.DXMenuItem(LR(1253, -1) & " " & LR(341, -1), New EventHandler(AddressOf OnCheckoutGrupa))
-					cBtnNewian.Image = imlSmall.Images.Item(7) 'red
-					CType(e.Menu, DevExpress.Utils.Menu.DXSubMenuItem).Items.Add(cBtnNewian)
+					menuItem = New DevExpress.Utils.Menu.DXMenuItem(LR(1253, -1) & " " & LR(341, -1), New EventHandler(AddressOf OnCheckoutGrupa))
+					menuItem.Image = imlSmall.Images.Item(7) 'red
+					CType(e.Menu, DevExpress.Utils.Menu.DXSubMenuItem).Items.Add(menuItem)
 				End If
 
 				'6
 				If MyStatusStavkeID = 2 Then
-					cBtnNewian = New DevExpress.Utils.Menu.DXMenuItem(LR(1175, -1), New EventHandler(AddressOf OnVauchersPrint))
-					cBtnNewian.BeginGroup = True
-					cBtnNewian.Image = imlSmall.Images.Item(2)
-					CType(e.Menu, DevExpress.Utils.Menu.DXSubMenuItem).Items.Add(cBtnNewian)
+					menuItem = New DevExpress.Utils.Menu.DXMenuItem(LR(1175, -1), New EventHandler(AddressOf OnVauchersPrint))
+					menuItem.BeginGroup = True
+					menuItem.Image = imlSmall.Images.Item(2)
+					CType(e.Menu, DevExpress.Utils.Menu.DXSubMenuItem).Items.Add(menuItem)
 				End If
 
 				'7
-				cBtnNewian = New DevExpress.Utils.Menu.DXMenuItem("Foilo", New EventHandler(AddressOf OnFolio))
-				cBtnNewian.Image = imlSmall.Images.Item(3)
-				CType(e.Menu, DevExpress.Utils.Menu.DXSubMenuItem).Items.Add(cBtnNewian)
+				menuItem = New DevExpress.Utils.Menu.DXMenuItem("Foilo", New EventHandler(AddressOf OnFolio))
+				menuItem.Image = imlSmall.Images.Item(3)
+				CType(e.Menu, DevExpress.Utils.Menu.DXSubMenuItem).Items.Add(menuItem)
 
 				'8
-				cBtnNewian = New DevExpress.Utils.Menu.DXMenuItem(LR(1733, -1), New EventHandler(AddressOf OnHistory))
-				cBtnNewian.Image = imlSmall.Images.Item(4)
-				CType(e.Menu, DevExpress.Utils.Menu.DXSubMenuItem).Items.Add(cBtnNewian)
+				menuItem = New DevExpress.Utils.Menu.DXMenuItem(LR(1733, -1), New EventHandler(AddressOf OnHistory))
+				menuItem.Image = imlSmall.Images.Item(4)
+				CType(e.Menu, DevExpress.Utils.Menu.DXSubMenuItem).Items.Add(menuItem)
 
 				'9
-				cBtnNewian = New DevExpress.Utils.Menu.DXMenuItem(LR(3156, -1), New EventHandler(AddressOf OnSuplatilac))
-				cBtnNewian.Image = imlSmall.Images.Item(0)
-				CType(e.Menu, DevExpress.Utils.Menu.DXSubMenuItem).Items.Add(cBtnNewian)
+				menuItem = New DevExpress.Utils.Menu.DXMenuItem(LR(3156, -1), New EventHandler(AddressOf OnSuplatilac))
+				menuItem.Image = imlSmall.Images.Item(0)
+				CType(e.Menu, DevExpress.Utils.Menu.DXSubMenuItem).Items.Add(menuItem)
 
 
 			Else
 				'za unassigned sobe opcije su
 				'a)folio-informacija
-				cBtnNewian = New DevExpress.Utils.Menu.DXMenuItem("Foilo", New EventHandler(AddressOf OnFolio))
-				cBtnNewian.Image = imlSmall.Images.Item(3)
-				CType(e.Menu, DevExpress.Utils.Menu.DXSubMenuItem).Items.Add(cBtnNewian)
+				menuItem = New DevExpress.Utils.Menu.DXMenuItem("Foilo", New EventHandler(AddressOf OnFolio))
+				menuItem.Image = imlSmall.Images.Item(3)
+				CType(e.Menu, DevExpress.Utils.Menu.DXSubMenuItem).Items.Add(menuItem)
 			End If
 
 
@@ -936,8 +936,8 @@ Public Class FrontDeskForm
     Dim mjesec As String = sender.text.ToString.PadLeft(2, "0")
     Dim dan As String = "01"
 
-    Dim quereza As Date = CDate(godina & "-" & mjesec & "-" & dan)
-    SC.GoToDate(quereza)
+    Dim datum As Date = CDate(godina & "-" & mjesec & "-" & dan)
+    SC.GoToDate(datum)
   End Sub
 #End Region
 
