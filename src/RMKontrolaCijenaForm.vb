@@ -367,9 +367,9 @@ Public Class RMKontrolaCijenaForm
     End Sub
 
     Private Sub cmdMP_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdMP.Click
-        Dim kalkayeMP As New KalkMPSvi
-        kalkayeMP.myZagID = zagID
-        kalkayeMP.myOpis = ""
+        Dim kalkMPForma As New KalkMPSvi
+        kalkMPForma.myZagID = zagID
+        kalkMPForma.myOpis = ""
         Dim lista As String = ""
 
         ' RowCount covers only the rows that pass the current filter, so the active checkboxes
@@ -381,9 +381,9 @@ Public Class RMKontrolaCijenaForm
                 lista = lista & ",'" & gView.GetRowCellValue(i, colRMS_SIFRA) & "'"
             End If
         Next
-        kalkayeMP.myNizArtikala = lista
-        kalkayeMP.MdiParent = Me.MdiParent
-        kalkayeMP.Show()
+        kalkMPForma.myNizArtikala = lista
+        kalkMPForma.MdiParent = Me.MdiParent
+        kalkMPForma.Show()
     End Sub
     Private Sub btnExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExport.Click
         Dim nazFajla As String = ""
