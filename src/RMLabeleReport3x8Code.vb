@@ -198,31 +198,31 @@ Public Class RMLabeleReport3x8Code
         Next
         ds.AcceptChanges()
         Dim deset As Integer = 100
-        Dim enovki As String = "00"
+        Dim decimale As String = "00"
         Dim Vbt, Vrf As Integer
         For i = 0 To (ds.Tables(0).Rows.Count - 1)
-            enovki = "00"
+            decimale = "00"
             ' With VS 2 the scale stays 100 with two zeros. Otherwise it is 10^gZ with gZ zeros,
             ' and unlisted gZ values fall back to 2.
             If VS <> 2 Then
                 If gZ = 1 Then
                     deset = 10
-                    enovki = "0"
+                    decimale = "0"
                 ElseIf gZ = 3 Then
                     deset = 1000
-                    enovki = "000"
+                    decimale = "000"
                 ElseIf gZ = 4 Then
                     deset = 10000
-                    enovki = "0000"
+                    decimale = "0000"
                 ElseIf gZ = 5 Then
                     deset = 100000
-                    enovki = "00000"
+                    decimale = "00000"
                 ElseIf gZ = 6 Then
                     deset = 1000000
-                    enovki = "000000"
+                    decimale = "000000"
                 Else
                     deset = 100
-                    enovki = "00"
+                    decimale = "00"
                 End If
             End If
             PripremiBroj(ds.Tables(0).Rows(i)("RMS_MPC"), Vbt, Vrf, deset)
@@ -230,15 +230,15 @@ Public Class RMLabeleReport3x8Code
             ' A nonzero fraction is left-padded to its width, e.g. 5 with gZ 2 gives "05". Zero
             ' keeps the preset zero string.
             If Not Vrf = 0 Then
-                enovki = Vrf
+                decimale = Vrf
                 If VS = 2 Then
-                    enovki = enovki.PadLeft(2, "0")
+                    decimale = decimale.PadLeft(2, "0")
                 Else
-                    enovki = enovki.PadLeft(deset.ToString.Length - 1, "0")
+                    decimale = decimale.PadLeft(deset.ToString.Length - 1, "0")
 
                 End If
             End If
-            ds.Tables(0).Rows(i)("RMZ_RF") = enovki
+            ds.Tables(0).Rows(i)("RMZ_RF") = decimale
         Next
         ds.AcceptChanges()
 
