@@ -337,14 +337,14 @@ Public Class TouchPlacanjeForm
         End If
 
         Dim tempDTR As DataRow
-        Dim dtants As New DataTable("Racun")
+        Dim dtRacun As New DataTable("Racun")
         Dim dtNarudzbe As New DataTable("Narudzbe")
         Dim sbNizRMSID = New System.Text.StringBuilder()
         Dim sbNizRMZID = New System.Text.StringBuilder()
         Dim nizRMZIDostalihNarudzbi As String = String.Empty
 
         If isSplit Then
-            dtants = CType(GCC.DataSource, DataTable).Clone
+            dtRacun = CType(GCC.DataSource, DataTable).Clone
             dtNarudzbe = CType(GCC.DataSource, DataTable).Clone
             Dim selektirano As Integer = Me.selektiranO.SelectedCount
             If selektirano = 0 Then
@@ -358,7 +358,7 @@ Public Class TouchPlacanjeForm
                 Dim v As Object = gView.GetRowCellValue(i, "CheckMarkSelection")
                 If Not IsNothing(v) Then
                     If CType(v, Boolean) Then
-                        dtants.ImportRow(tempDTR)
+                        dtRacun.ImportRow(tempDTR)
                         If sbNizRMSID.Length = 0 Then
                             sbNizRMSID.Append(tempDTR("RMS_ID"))
                             sbNizRMZID.Append(tempDTR("RMZ_ID"))
@@ -380,7 +380,7 @@ Public Class TouchPlacanjeForm
                 nizRMZIDostalihNarudzbi = sbNizRMZID.ToString()
             End If
         Else
-            dtants = CType(GCC.DataSource, DataTable).Copy
+            dtRacun = CType(GCC.DataSource, DataTable).Copy
             nizRMZIDostalihNarudzbi = nizNarudzbi
         End If
 
@@ -404,21 +404,21 @@ Public Class TouchPlacanjeForm
         If Not (_SetPlacanjeVeciCallback Is Nothing) Then
             ' Mode 3 sends no order list and always treats the table as one whole bill.
             If myNacin = 3 Then 'cijeli racun redom
-                _SetPlacanjeVeciCallback.Invoke(txtKupacA.Text, "", True, trenutniNPID, trenutniNPTip, ceUplaceno.EditValue, ceIznosRacuna.EditValue, dtants, odgodjenoPlacanje, CInt(Me.lblPossID.Text), Me.lblBrojSobe.Text)
+                _SetPlacanjeVeciCallback.Invoke(txtKupacA.Text, "", True, trenutniNPID, trenutniNPTip, ceUplaceno.EditValue, ceIznosRacuna.EditValue, dtRacun, odgodjenoPlacanje, CInt(Me.lblPossID.Text), Me.lblBrojSobe.Text)
 
                 Me.DialogResult = DialogResult.OK
             Else
                 If myNacin = 2 Then 'može se razdvojiti na račune
                     'postavljam šta tretiram kao cijeli račun
-                    If dtants.Rows.Count = CType(GCC.DataSource, DataTable).Rows.Count Then
-                        _SetPlacanjeVeciCallback.Invoke(txtKupacA.Text, nizRMZIDostalihNarudzbi, True, trenutniNPID, trenutniNPTip, ceUplaceno.EditValue, ceIznosRacuna.EditValue, dtants, odgodjenoPlacanje, CInt(Me.lblPossID.Text), Me.lblBrojSobe.Text)
+                    If dtRacun.Rows.Count = CType(GCC.DataSource, DataTable).Rows.Count Then
+                        _SetPlacanjeVeciCallback.Invoke(txtKupacA.Text, nizRMZIDostalihNarudzbi, True, trenutniNPID, trenutniNPTip, ceUplaceno.EditValue, ceIznosRacuna.EditValue, dtRacun, odgodjenoPlacanje, CInt(Me.lblPossID.Text), Me.lblBrojSobe.Text)
                         Me.DialogResult = DialogResult.OK
                     Else
                         ' A partial split sends the RMS_ID list from the selection and False. The
                         ' unselected rows then become the new single-bill table, the grid reloads
                         ' from it, and the window returns to the orders panel with DialogResult
                         ' None so the next part can be paid.
-                        _SetPlacanjeVeciCallback.Invoke(txtKupacA.Text, nizNarudzbi, False, trenutniNPID, trenutniNPTip, ceUplaceno.EditValue, ceIznosRacuna.EditValue, dtants, odgodjenoPlacanje, CInt(Me.lblPossID.Text), Me.lblBrojSobe.Text)
+                        _SetPlacanjeVeciCallback.Invoke(txtKupacA.Text, nizNarudzbi, False, trenutniNPID, trenutniNPTip, ceUplaceno.EditValue, ceIznosRacuna.EditValue, dtRacun, odgodjenoPlacanje, CInt(Me.lblPossID.Text), Me.lblBrojSobe.Text)
                         If Not myDTJednogRacuna Is Nothing Then
                             myDTJednogRacuna.Clear()
                             myDTJednogRacuna.Dispose()
@@ -439,7 +439,7 @@ Public Class TouchPlacanjeForm
                         Me.DialogResult = Windows.Forms.DialogResult.None
                     End If
                 Else
-                    _SetPlacanjeVeciCallback.Invoke(txtKupacA.Text, nizNarudzbi, True, trenutniNPID, trenutniNPTip, ceUplaceno.EditValue, ceIznosRacuna.EditValue, dtants, odgodjenoPlacanje, CInt(Me.lblPossID.Text), Me.lblBrojSobe.Text)
+                    _SetPlacanjeVeciCallback.Invoke(txtKupacA.Text, nizNarudzbi, True, trenutniNPID, trenutniNPTip, ceUplaceno.EditValue, ceIznosRacuna.EditValue, dtRacun, odgodjenoPlacanje, CInt(Me.lblPossID.Text), Me.lblBrojSobe.Text)
 
                     Me.DialogResult = DialogResult.OK
                 End If
