@@ -82,16 +82,16 @@ Public Class classCarinskeTarife
         cc.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudSifrarnici"))
 
         Try
-            Dim outged As String = cc.Brisi_CarinskeTarife(gFirmaGUID, ID)
+            Dim result As String = cc.Brisi_CarinskeTarife(gFirmaGUID, ID)
             cc.Close()
             ' An empty reply means the delete succeeded. A reply starting with "ERROR:" is shown
             ' as is; any other reply is a "|"-separated list of message IDs.
-            If Not String.IsNullOrWhiteSpace(outged) Then
+            If Not String.IsNullOrWhiteSpace(result) Then
                 ret = False
-                If outged.StartsWith("ERROR:") Then
-                    ErrorMessage(outged)
+                If result.StartsWith("ERROR:") Then
+                    ErrorMessage(result)
                 Else
-                    Dim TempArrayError() As String = outged.Split("|"c)
+                    Dim TempArrayError() As String = result.Split("|"c)
                     Dim i As Integer = 0
                     Dim sb As New Text.StringBuilder
                     For i = 0 To TempArrayError.GetLength(0) - 1
@@ -357,20 +357,20 @@ Public Class classCarinskeTarife
         cc.ClientCredentials.UserName.Password = gAutoLoginPassword
         cc.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRefreshByte"))
 
-        Dim outged As String = ""
+        Dim result As String = ""
         Dim OutBytes() As Byte = Nothing
 
         Try
-            ' If the call throws, outged carries the exception text, the block below is skipped
+            ' If the call throws, result carries the exception text, the block below is skipped
             ' and the cache stays unchanged.
-            OutBytes = cc.Refresh_CarinskeTarife(gFirmaGUID, ULCONVERSIONDATE, cacheCarinskeTarife_Tip, LASTREFRESH, outged)
+            OutBytes = cc.Refresh_CarinskeTarife(gFirmaGUID, ULCONVERSIONDATE, cacheCarinskeTarife_Tip, LASTREFRESH, result)
             cc.Close()
         Catch ex As Exception
             cc.Abort()
-            outged = ex.ToString()
+            result = ex.ToString()
         End Try
 
-        If outged = "" Then
+        If result = "" Then
 
             Dim Podaci As DataSet = UnZip_MS_HDD(New IO.MemoryStream(OutBytes))
 
@@ -466,7 +466,7 @@ Public Class classCarinskeTarife
 
         Else
             cacheCarinskeTarife_Nacin = prevNacin
-            GlobalServiceMessage("classCarinskeTarife-Queue", outged)
+            GlobalServiceMessage("classCarinskeTarife-Queue", result)
         End If
     End Sub
 
