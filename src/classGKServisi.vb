@@ -183,7 +183,7 @@ Public Class classGKServisi
     Friend Shared Function PDVObrazac(ByRef OdDat As Date, DoDat As Date) As DataTable
 
         Dim dt As New DataTable
-        Dim ZathwavajObjectu As Boolean = False
+        Dim Closed As Boolean = False
 
         Dim proxy As New CloudGK.CloudGKClient
         proxy.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
@@ -199,12 +199,12 @@ Public Class classGKServisi
             proxy.Close()
             ' This is set only after Close succeeds. Otherwise Finally aborts the channel, because
             ' Close on a faulted WCF channel throws.
-            ZathwavajObjectu = True
+            Closed = True
         Catch ex As Exception
             GlobalServiceMessage("classGKServisi-PDVObrazac", ex.ToString)
             dt = Nothing
         Finally
-            If Not ZathwavajObjectu Then proxy.Abort()
+            If Not Closed Then proxy.Abort()
         End Try
 
         Return dt

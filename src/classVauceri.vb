@@ -100,7 +100,7 @@ Public Class classVauceri
 
     Friend Shared Function PopulateGridZag() As DataTable
         Dim objRemote_service As New CloudRMServisi4.CloudRMServisi4Client
-        Dim bljeskaServis = False
+        Dim Closed = False
 
         objRemote_service.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
         objRemote_service.ClientCredentials.UserName.Password = gAutoLoginPassword
@@ -114,13 +114,13 @@ Public Class classVauceri
             Try
                 cachoVauceri = objRemote_service.Vauceri_PopulateGridZag(gFirmaGUID)
                 objRemote_service.Close()
-                bljeskaServis = True
+                Closed = True
             Catch ex As Exception
                 GlobalServiceMessage("classVauceri" & "_" & System.Reflection.MethodBase.GetCurrentMethod().Name, ex.ToString)
             Finally
                 ' Close is reached only on success. Otherwise the channel is aborted, because
                 ' closing a faulted WCF channel would throw again.
-                If bljeskaServis = False Then
+                If Closed = False Then
                     objRemote_service.Abort()
                 End If
             End Try
@@ -135,7 +135,7 @@ Public Class classVauceri
 
     Friend Shared Function PopulateGridSta(ZagID As Integer) As DataTable
         Dim objRemote_service As New CloudRMServisi4.CloudRMServisi4Client
-        Dim bljeskaServis = False
+        Dim Closed = False
 
         objRemote_service.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
         objRemote_service.ClientCredentials.UserName.Password = gAutoLoginPassword
@@ -146,11 +146,11 @@ Public Class classVauceri
             Try
                 cachoVauceri = objRemote_service.Vauceri_PopulateGridSta(gFirmaGUID, ZagID)
                 objRemote_service.Close()
-                bljeskaServis = True
+                Closed = True
             Catch ex As Exception
                 GlobalServiceMessage("classVauceri" & "_" & System.Reflection.MethodBase.GetCurrentMethod().Name, ex.ToString)
             Finally
-                If bljeskaServis = False Then
+                If Closed = False Then
                     objRemote_service.Abort()
                 End If
             End Try
@@ -165,7 +165,7 @@ Public Class classVauceri
 
     Friend Shared Function LoadZaglavlje(zagID As Integer) As DataTable
         Dim objRemote_service As New CloudRMServisi4.CloudRMServisi4Client
-        Dim bljeskaServis = False
+        Dim Closed = False
 
         objRemote_service.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
         objRemote_service.ClientCredentials.UserName.Password = gAutoLoginPassword
@@ -176,11 +176,11 @@ Public Class classVauceri
             Try
                 cachoVauceri = objRemote_service.Vauceri_LoadZaglavlje(gFirmaGUID, zagID)
                 objRemote_service.Close()
-                bljeskaServis = True
+                Closed = True
             Catch ex As Exception
                 GlobalServiceMessage("classVauceri" & "_" & System.Reflection.MethodBase.GetCurrentMethod().Name, ex.ToString)
             Finally
-                If bljeskaServis = False Then
+                If Closed = False Then
                     objRemote_service.Abort()
                 End If
             End Try
@@ -195,7 +195,7 @@ Public Class classVauceri
 
     Friend Shared Function LoadStavku(staID As Integer) As DataTable
         Dim objRemote_service As New CloudRMServisi4.CloudRMServisi4Client
-        Dim bljeskaServis = False
+        Dim Closed = False
 
         objRemote_service.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
         objRemote_service.ClientCredentials.UserName.Password = gAutoLoginPassword
@@ -206,11 +206,11 @@ Public Class classVauceri
             Try
                 cachoVauceri = objRemote_service.Vauceri_LoadStavku(gFirmaGUID, staID)
                 objRemote_service.Close()
-                bljeskaServis = True
+                Closed = True
             Catch ex As Exception
                 GlobalServiceMessage("classVauceri" & "_" & System.Reflection.MethodBase.GetCurrentMethod().Name, ex.ToString)
             Finally
-                If bljeskaServis = False Then
+                If Closed = False Then
                     objRemote_service.Abort()
                 End If
             End Try
@@ -228,7 +228,7 @@ Public Class classVauceri
         ' exception message if the call fails.
         BrisiZaglavlje = ""
         Dim objRemote_service As New CloudRMServisi4.CloudRMServisi4Client
-        Dim bljeskaServis = False
+        Dim Closed = False
 
         objRemote_service.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
         objRemote_service.ClientCredentials.UserName.Password = gAutoLoginPassword
@@ -238,12 +238,12 @@ Public Class classVauceri
             Try
                 BrisiZaglavlje = objRemote_service.Vauceri_BrisiZaglavlje(gFirmaGUID, zagID)
                 objRemote_service.Close()
-                bljeskaServis = True
+                Closed = True
             Catch ex As Exception
                 BrisiZaglavlje = ex.Message
                 GlobalServiceMessage("classVauceri" & "_" & System.Reflection.MethodBase.GetCurrentMethod().Name, ex.ToString)
             Finally
-                If bljeskaServis = False Then
+                If Closed = False Then
                     objRemote_service.Abort()
                 End If
             End Try
@@ -253,7 +253,7 @@ Public Class classVauceri
     Friend Shared Function BrisiStavku(staID As Integer) As String
         BrisiStavku = ""
         Dim objRemote_service As New CloudRMServisi4.CloudRMServisi4Client
-        Dim bljeskaServis = False
+        Dim Closed = False
 
         objRemote_service.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
         objRemote_service.ClientCredentials.UserName.Password = gAutoLoginPassword
@@ -263,12 +263,12 @@ Public Class classVauceri
             Try
                 BrisiStavku = objRemote_service.Vauceri_BrisiStavku(gFirmaGUID, staID)
                 objRemote_service.Close()
-                bljeskaServis = True
+                Closed = True
             Catch ex As Exception
                 BrisiStavku = ex.Message
                 GlobalServiceMessage("classVauceri" & "_" & System.Reflection.MethodBase.GetCurrentMethod().Name, ex.ToString)
             Finally
-                If bljeskaServis = False Then
+                If Closed = False Then
                     objRemote_service.Abort()
                 End If
             End Try
@@ -288,20 +288,20 @@ Public Class classVauceri
         objRemote_service.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
         objRemote_service.ClientCredentials.UserName.Password = gAutoLoginPassword
         objRemote_service.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRMServisi4"))
-        Dim bljeskaServis = False
+        Dim Closed = False
 
         Try
             ' Greska is passed on to the form after the call, so it carries the service's error
             ' text. If the call throws, NewID stays 0 and the form is still notified.
             NewID = objRemote_service.Vauceri_SnimiZaglavlje(gFirmaGUID, zagID, Naziv, izdavacID, vrijediOd, vrijediDo, vrijednost, tip, nizSkladista, isNew, Greska)
             objRemote_service.Close()
-            bljeskaServis = True
+            Closed = True
         Catch ex As Exception
             ' Errors are logged under the runtime type name joined by "-", unlike the
             ' "classVauceri_" prefix used by the shared methods.
             GlobalServiceMessage(Me.GetType().Name & "-" & System.Reflection.MethodBase.GetCurrentMethod().Name, ex.ToString)
         Finally
-            If bljeskaServis = False Then
+            If Closed = False Then
                 objRemote_service.Abort()
             End If
         End Try
@@ -324,16 +324,16 @@ Public Class classVauceri
         objRemote_service.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
         objRemote_service.ClientCredentials.UserName.Password = gAutoLoginPassword
         objRemote_service.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRMServisi4"))
-        Dim bljeskaServis = False
+        Dim Closed = False
 
         Try
             NewID = objRemote_service.Vauceri_SnimiStavku(gFirmaGUID, staID, zagID, SerBr, Kolicina, isNew, Greska)
             objRemote_service.Close()
-            bljeskaServis = True
+            Closed = True
         Catch ex As Exception
             GlobalServiceMessage(Me.GetType().Name & "-" & System.Reflection.MethodBase.GetCurrentMethod().Name, ex.ToString)
         Finally
-            If bljeskaServis = False Then
+            If Closed = False Then
                 objRemote_service.Abort()
             End If
         End Try
@@ -355,16 +355,16 @@ Public Class classVauceri
         objRemote_service.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
         objRemote_service.ClientCredentials.UserName.Password = gAutoLoginPassword
         objRemote_service.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRMServisi4"))
-        Dim bljeskaServis = False
+        Dim Closed = False
 
         Try
             Greska = objRemote_service.Vauceri_ImportSerijskih(gFirmaGUID, zagID, data)
             objRemote_service.Close()
-            bljeskaServis = True
+            Closed = True
         Catch ex As Exception
             GlobalServiceMessage(Me.GetType().Name & "-" & System.Reflection.MethodBase.GetCurrentMethod().Name, ex.ToString)
         Finally
-            If bljeskaServis = False Then
+            If Closed = False Then
                 objRemote_service.Abort()
             End If
         End Try
