@@ -19,10 +19,10 @@ Public Class RMGarancija
         Dim OsigurajSofaMMRM As Boolean = ImaLicencuSofaMM()
 
         Dim tabFIRM As New DataTable
-        Dim BlaguajnaLocationksaServisnaKlasa As New CloudRM.CloudRMClient()
-        BlaguajnaLocationksaServisnaKlasa.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
-        BlaguajnaLocationksaServisnaKlasa.ClientCredentials.UserName.Password = gAutoLoginPassword
-        BlaguajnaLocationksaServisnaKlasa.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRM"))
+        Dim proxy As New CloudRM.CloudRMClient()
+        proxy.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        proxy.ClientCredentials.UserName.Password = gAutoLoginPassword
+        proxy.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRM"))
 
         Dim strOrderBy As String
         Dim SifraPrefix As String = String.Empty
@@ -35,14 +35,14 @@ Public Class RMGarancija
             If Not (isFU) Then
                 ' Copy detaches the table from the returned DataSet, since a DataTable can belong
                 ' to only one DataSet and is added to RmIzvjestaji1 below.
-                tabFIRM = BlaguajnaLocationksaServisnaKlasa.PrintFaktura(gFirmaGUID, FazID, strOrderBy).Tables(0).Copy
+                tabFIRM = proxy.PrintFaktura(gFirmaGUID, FazID, strOrderBy).Tables(0).Copy
             Else
-                tabFIRM = BlaguajnaLocationksaServisnaKlasa.PrintFaktura_FU(gFirmaGUID, FazID, strOrderBy).Tables(0).Copy
+                tabFIRM = proxy.PrintFaktura_FU(gFirmaGUID, FazID, strOrderBy).Tables(0).Copy
             End If
 
-            BlaguajnaLocationksaServisnaKlasa.Close()
+            proxy.Close()
         Catch ex As Exception
-            BlaguajnaLocationksaServisnaKlasa.Abort()
+            proxy.Abort()
             MsgBox(ex.ToString)
             ' On failure the error is shown and the constructor returns before any table is added
             ' to RmIzvjestaji1.

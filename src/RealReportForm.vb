@@ -59,13 +59,13 @@ Public Class RealReportForm
         Dim Output As String = ""
         Dim CloseOK As Boolean = False
 
-        Dim SiriliClient As LineWin.CloudRealEstate.CloudRealClient = New LineWin.CloudRealEstate.CloudRealClient()
-        SiriliClient.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
-        SiriliClient.ClientCredentials.UserName.Password = gAutoLoginPassword
-        SiriliClient.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudReal"))
+        Dim realClient As LineWin.CloudRealEstate.CloudRealClient = New LineWin.CloudRealEstate.CloudRealClient()
+        realClient.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
+        realClient.ClientCredentials.UserName.Password = gAutoLoginPassword
+        realClient.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudReal"))
         Try
-            b = SiriliClient.Statistika_PopulateGrid(gFirmaGUID, gLanguage, Output)
-            SiriliClient.Close()
+            b = realClient.Statistika_PopulateGrid(gFirmaGUID, gLanguage, Output)
+            realClient.Close()
             CloseOK = True
             ' A non-empty Output is treated as a service error, so nothing is bound and the grid
             ' keeps its earlier state.
@@ -79,7 +79,7 @@ Public Class RealReportForm
         Finally
             ' CloseOK turns True only after Close returns, so a failed call or a failed Close ends
             ' in Abort rather than leaving the channel open.
-            If CloseOK = False Then SiriliClient.Abort()
+            If CloseOK = False Then realClient.Abort()
         End Try
 
         ' A null payload with an empty Output leaves the grid unbound and shows no message.
