@@ -12,7 +12,7 @@ Public Class RMLabeleReport3x8BM
         Dim dsPomocna As New DataSet("Izvjestaji1")
         Dim CRM As New CloudRMClient
 
-        Dim Porucka As String = String.Empty
+        Dim Poruka As String = String.Empty
         CRM.ClientCredentials.UserName.UserName = gAutoLoginKorisnik 'vlasnik ove firme u CloudRM
         CRM.ClientCredentials.UserName.Password = gAutoLoginPassword
         CRM.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRM"))
@@ -26,11 +26,11 @@ Public Class RMLabeleReport3x8BM
                 HashBojanke = EncryptString(Sort, Bojanka)
                 HashBojanke = Bojanka & HashBojanke
 
-                dsPomocna = CRM.PrintReports(gFirmaGUID, RMZ_ID, HashBojanke, Porucka)
+                dsPomocna = CRM.PrintReports(gFirmaGUID, RMZ_ID, HashBojanke, Poruka)
                 CRM.Close()
                 ' A service message stops construction and leaves the report without data.
-                If Not String.IsNullOrEmpty(Porucka) Then
-                    WarningMessage(Porucka)
+                If Not String.IsNullOrEmpty(Poruka) Then
+                    WarningMessage(Poruka)
                     Exit Sub
                 End If
             Catch ex As Exception
@@ -46,12 +46,12 @@ Public Class RMLabeleReport3x8BM
                 DT1.TableName = "DT"
                 DataSetPomocni.Tables.Add(DT1)
 
-                dsPomocna = CRM.PrintReports_Labele(gFirmaGUID, DataSetPomocni, Sklad, VS, Porucka)
+                dsPomocna = CRM.PrintReports_Labele(gFirmaGUID, DataSetPomocni, Sklad, VS, Poruka)
                 CRM.Close()
 
                 DataSetPomocni.Dispose()
-                If Not String.IsNullOrEmpty(Porucka) Then
-                    WarningMessage(Porucka)
+                If Not String.IsNullOrEmpty(Poruka) Then
+                    WarningMessage(Poruka)
                     Exit Sub
                 End If
             Catch ex As Exception

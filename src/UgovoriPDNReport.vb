@@ -98,11 +98,11 @@ Public Class UgovoriPDNReport
 
 
         Try
-            Dim sIspata As String = FormatDateTime(DatumIsplate, vbShortDate)
+            Dim sIsplata As String = FormatDateTime(DatumIsplate, vbShortDate)
             ' Date separators become "/" before Kockice; any formatting failure leaves the field
             ' blank.
-            sIspata = sIspata.Replace(".", "/")
-            txtIsplata.Text = Kockice(sIspata)
+            sIsplata = sIsplata.Replace(".", "/")
+            txtIsplata.Text = Kockice(sIsplata)
         Catch
             txtIsplata.Text = ""
         End Try
