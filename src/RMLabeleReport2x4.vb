@@ -195,7 +195,7 @@ Public Class RMLabeleReport2x4
                 ' OJ_NAZIV keeps the full price and RMS_MPC gets the discounted one, e.g. MPC
                 ' 10.00 with Popust 5 shows 10.00 and 9.50.
                 objDS.Tables(0).Rows(i).Item("OJ_NAZIV") = FormatNumber(objDS.Tables(0).Rows(i).Item("RMS_MPC"), 2)
-                objDS.Tables(0).Rows(i).Item("RMS_MPC") = FormatNumber(objDS.Tables(0).Rows(i).Item("RMS_MPC") - ((objDS.Tables(0).Rows(i).Item("RMS_MPC") * CDec(Popust)) / 100), 2)
+                objDS.Tables(0).Rows(i).Item("RMS_MPC") = FormatNumber(objDS.Tables(0).Rows(i).Item("RMS_MPC") - ((objDS.Tables(0).Rows(i).Item("RMS_MPC") * Popust) / 100), 2)
                 Me.lblPopust.Visible = True
                 Me.lblPopust2.Visible = True
                 Me.lblPopust.Text = "Cijena za gotovinsko plaćanje:"
