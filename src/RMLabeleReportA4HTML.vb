@@ -420,7 +420,7 @@ Public Class RMLabeleReportA4HTML
             Me.fldHTMLText.Font = New Drawing.Font(Me.fldHTMLText.Font.Name, CSng(ZebraFontSize), Me.fldHTMLText.Font.Style, Me.fldHTMLText.Font.Unit)
 
             _dr = _dtHTML.NewRow
-            _dr("HTMLText") = CType(_sadrzaj, String)
+            _dr("HTMLText") = _sadrzaj
             ' BARKOD and SIFRA feed the EAN13 and Code128 bindings.
             _dr("BARKOD") = ds.Tables(0).Rows(_i)("RMS_UNESENIBARKOD")
             _dr("SIFRA") = ds.Tables(0).Rows(_i)("RMS_SIFRA")

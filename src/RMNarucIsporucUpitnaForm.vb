@@ -291,7 +291,7 @@ Public Class RMNarucIsporucUpitnaForm
 
             Case 1
                 dtOd = CDate("01/01/" & Year(Now))
-                dtOd = CDate(FormatDateTime(CDate(dtOd), DateFormat.ShortDate))
+                dtOd = CDate(FormatDateTime(dtOd, DateFormat.ShortDate))
                 dtDo = CDate(FormatDateTime(Now, DateFormat.ShortDate))
 
             Case 2

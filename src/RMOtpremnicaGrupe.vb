@@ -189,7 +189,7 @@ Public Class RMOtpremnicaGrupe
             gg = ""
             gg = LR(557) & " " & LR(783).ToLower & ":"
             gg = gg.PadRight(20)
-            gg = gg & FormatNumber(CDec(sumaMase), 5) & " / " & FormatNumber(CDec(sumaMaseBrutto), 5)
+            gg = gg & FormatNumber(sumaMase, 5) & " / " & FormatNumber(sumaMaseBrutto, 5)
             fldSumaMase.Text = gg
         Else
             fldSumaMase.Visible = False
@@ -197,7 +197,7 @@ Public Class RMOtpremnicaGrupe
         If sumaMase <> 0 Or sumaZapremine <> 0 Then
             gg = LR(557) & " " & LR(1779).ToLower & ":"
             gg = gg.PadRight(20)
-            gg = gg & FormatNumber(CDec(sumaZapremine), 3)
+            gg = gg & FormatNumber(sumaZapremine, 3)
             fldSumaZapremine.Text = gg
         Else
             fldSumaZapremine.Visible = False
@@ -263,7 +263,7 @@ Public Class RMOtpremnicaGrupe
         End If
 
         ' With an empty table this looks up warehouse -1.
-        lblMjestoIzdavanja.Text = LR(2160) & ": " & GetMjestoIzdavanja(CShort(KontoSklad))
+        lblMjestoIzdavanja.Text = LR(2160) & ": " & GetMjestoIzdavanja(KontoSklad)
 
         'RESURSI
         FixedResursi()

@@ -1285,9 +1285,9 @@ Public Class classZING
             SalesPayloadAddData.ShipToCountry = NullToPrazno(dtStavke.Rows(0)("DrzavaIme"))
             SalesPayloadAddData.ShipToLine = NullToPrazno(dtStavke.Rows(0)("P_ULICA"))
             SalesPayloadAddData.ShipToPostalCode = NullToPrazno(dtStavke.Rows(0)("P_ZIP"))
-            SalesPayloadAddData.DiscountAmount = CDec(ukupanPopust)
+            SalesPayloadAddData.DiscountAmount = ukupanPopust
             SalesPayloadAddData.FreightAmount = 0
-            SalesPayloadAddData.TotalTax = CDec(ukupanPDV)
+            SalesPayloadAddData.TotalTax = ukupanPDV
             SalesPayloadAddData.MerchantTaxID = GetFirma.PIB
             SalesPayloadAddData.RetailChannelType = 1
             SalesPayloadAddData.TerminalID = 1
