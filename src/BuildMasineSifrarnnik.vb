@@ -89,7 +89,7 @@ Public Class BuildMasineSifrarnnik
             btnPrintaj.Enabled = True
         End If
 
-        If GetUser.UserRights(gFirmaGUID).mnuBuild = 1 Or gOnlineOffLine = 0 Then
+        If GetUser.UserRights(gFirmaGUID).mnuBuild = 1 Or gOnlineOffLine = OnlineOffLine.OffLine Then
         End If
 
     End Sub

@@ -205,7 +205,7 @@ Public Class CRMRuteForm
         End If
 
         ' Offline mode disables new, edit and delete regardless of row count.
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             btnIzmjeni.Enabled = False
             btnBrisi.Enabled = False
             btnNovi.Enabled = False
@@ -474,7 +474,7 @@ Public Class CRMRuteForm
             If Not (gvZag.FocusedRowHandle = Int32.MinValue Or gvZag.FocusedRowHandle = -2147483646) Then
 
                 ' Negative route ids are not deleted while online.
-                If CInt(gvZag.GetRowCellDisplayText(gvZag.FocusedRowHandle, colRutaID)) < 0 And gOnlineOffLine = 1 Then
+                If CInt(gvZag.GetRowCellDisplayText(gvZag.FocusedRowHandle, colRutaID)) < 0 And gOnlineOffLine = OnlineOffLine.OnLine Then
                     Exit Sub
                 End If
 

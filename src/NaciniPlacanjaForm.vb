@@ -89,7 +89,7 @@ Public Class NaciniPlacanjaForm
             btnPrintaj.Enabled = True
         End If
 
-        If (gOnlineOffLine = 0) Then
+        If (gOnlineOffLine = OnlineOffLine.OffLine) Then
             btnIzmjeni.Enabled = False
             btnBrisi.Enabled = False
             btnNovi.Enabled = False
@@ -272,7 +272,7 @@ Public Class NaciniPlacanjaForm
             If (GView.FocusedRowHandle >= 0) Then
                 ' When gOnlineOffLine is 1, rows with a negative ID cannot be edited. The ID is
                 ' parsed from the cell's display text, so that text must be a plain integer.
-                If (CInt(GView.GetRowCellDisplayText(GView.FocusedRowHandle, colNP_ID)) < 0) And (gOnlineOffLine = 1) Then Exit Sub
+                If (CInt(GView.GetRowCellDisplayText(GView.FocusedRowHandle, colNP_ID)) < 0) And (gOnlineOffLine = OnlineOffLine.OnLine) Then Exit Sub
                 Call ClearFields()
                 myID = GView.GetRowCellValue(GView.FocusedRowHandle, colNP_ID)
                 Call LockBasicWindow(True)
@@ -310,7 +310,7 @@ Public Class NaciniPlacanjaForm
             ' Stops on any negative handle, such as group rows and the auto-filter row. Every other
             ' handle is treated as a data row.
             If (GView.FocusedRowHandle < 0) Then : Exit Sub : End If
-            If (CInt(GView.GetRowCellDisplayText(GView.FocusedRowHandle, colNP_ID)) < 0) And (gOnlineOffLine = 1) Then Exit Sub
+            If (CInt(GView.GetRowCellDisplayText(GView.FocusedRowHandle, colNP_ID)) < 0) And (gOnlineOffLine = OnlineOffLine.OnLine) Then Exit Sub
             Dim myMessage As String = ""
             myRowIndex = 0
             myID = GView.GetRowCellValue(GView.FocusedRowHandle, colNP_ID)

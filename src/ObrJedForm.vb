@@ -108,7 +108,7 @@ Public Class ObrJedForm
             btnPrintaj.Enabled = True
         End If
 
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             btnIzmjeni.Enabled = False
             btnBrisi.Enabled = False
             btnNovi.Enabled = False

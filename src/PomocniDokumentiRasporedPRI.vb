@@ -90,7 +90,7 @@ Public Class PomocniDokumentiRasporedPRI
         Try
             ' When gOnlineOffLine is not 1, no call is made, ds stays empty and dtKalk keeps the
             ' previous list.
-            If gOnlineOffLine = 1 Then
+            If gOnlineOffLine = OnlineOffLine.OnLine Then
                 ds = wsR.PomDok_RasporedKolicinaSaLagera(gFirmaGUID, CInt(LookUpSkladista.EditValue))
                 wsR.Close()
             End If
@@ -227,7 +227,7 @@ Public Class PomocniDokumentiRasporedPRI
             ws.ClientCredentials.UserName.Password = gAutoLoginPassword
             ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRMServisi"))
             Try
-                If gOnlineOffLine = 1 Then
+                If gOnlineOffLine = OnlineOffLine.OnLine Then
 
                     ' Stock is requested for a window from one day ago until now.
                     dt = ws.ArtikalInfo_Datumi(gFirmaGUID, zaSifru, "", "", "0", False, New Guid(GetUser().UserID), 0, True, "", 0, "", "", "", DateAdd(DateInterval.Day, -1, Now), Now, ErrorMsg)

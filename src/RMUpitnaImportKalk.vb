@@ -29,7 +29,7 @@ Public Class RMUpitnaImportKalk
 
     Private Sub btnSnimi_Click(sender As Object, e As EventArgs) Handles btnSnimi.Click
         ' Only the value 1 runs the creation; any other value shows the offline notice.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             If Not LookUpSkladistaNa.EditValue Is Nothing Then
                 ' CShort throws OverflowException if the selected SKL_ID is outside the Short
                 ' range.

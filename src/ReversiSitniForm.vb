@@ -108,7 +108,7 @@ Public Class ReversiSitniForm
             btnPrint.Enabled = False
         End If
         ' Provjera Usera.
-        If GetUser.UserRights.Item(gFirmaGUID).mnuSS < 1 Or gOnlineOffLine = 0 Then
+        If GetUser.UserRights.Item(gFirmaGUID).mnuSS < 1 Or gOnlineOffLine = OnlineOffLine.OffLine Then
             btnIzmjeni.Enabled = False
         End If
     End Sub

@@ -64,7 +64,7 @@ Public Class SSDnevniForm
         OnRequestSifrarnici("tblStalnaSredstva")
         Check_Available("tblKonta,tblVrsteNaloga")
 
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             ' Offline, the master cache is built before PopulateGrid clones its structure. If the
             ' cached XML cannot be read, the Catch leaves the cache empty.
             classSSDnevni.cachoSSMaster_CreateStructure()
@@ -284,7 +284,7 @@ Public Class SSDnevniForm
         xDTGodine.Rows.Add(myDRow)
 
         'Update DataSource
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
 
             Dim Cdoc2 As New classGKDnevni
             Cdoc2.CallClientCallback = New PravilaIzvodaDelegat(AddressOf DisplayDataGodine)
@@ -1074,7 +1074,7 @@ Public Class SSDnevniForm
 
         ' Posting is refused offline. The Enabled check applies the view mode and rights set in
         ' ButtonsEnabled.
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             WarningMessage(LR(2746, -1))       'Knjiženje nije moguće u Offline režimu!
             Exit Sub
         End If
@@ -1205,7 +1205,7 @@ Public Class SSDnevniForm
 
         ' Offline everything is disabled. Online, a line without a document can only attach one,
         ' and a line with a document can only be viewed or have it deleted.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             If cm_Postoji = "" Then
                 cm_new.Enabled = True
                 cm_view.Enabled = False

@@ -185,7 +185,7 @@ Public Class SVKaroserija
 
         ' When gOnlineOffLine is 0, adding, editing and deleting are blocked whatever the row
         ' count. Printing is still allowed.
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             btnIzmjeni.Enabled = False
             btnBrisi.Enabled = False
             btnNovi.Enabled = False
@@ -193,7 +193,7 @@ Public Class SVKaroserija
     End Sub
 
     Private Sub GView_KeyDown(sender As Object, e As KeyEventArgs) Handles GView.KeyDown
-        If gOnlineOffLine = 0 Then Exit Sub
+        If gOnlineOffLine = OnlineOffLine.OffLine Then Exit Sub
         Select Case e.KeyCode
             Case Keys.Enter
                 Izmjeni()
@@ -207,7 +207,7 @@ Public Class SVKaroserija
     End Sub
 
     Private Sub GView_RowClick(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowClickEventArgs) Handles GView.RowClick
-        If gOnlineOffLine = 0 Then Exit Sub
+        If gOnlineOffLine = OnlineOffLine.OffLine Then Exit Sub
         ' Negative row handles, such as the auto-filter row, must not open the editor.
         If e.Button = Windows.Forms.MouseButtons.Left And e.Clicks >= 2 Then If e.RowHandle >= 0 Then Izmjeni()
     End Sub

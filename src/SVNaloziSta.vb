@@ -182,7 +182,7 @@ Public Class SVNaloziSta
 
     Private Sub lblSifra_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblSifra.Click
         ' The item info form opens only when gOnlineOffLine is 1.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim F As New RMArtikalInfoForm
             F.VrstaPoziva = VrstaPozivaEnum.BezOznake

@@ -189,7 +189,7 @@ Public Class SVNormativiForm
 
     ' Must stay after the row-count check so offline mode overrides it. Printing is left as that
     ' check set it.
-    If gOnlineOffLine = 0 Then
+    If gOnlineOffLine = OnlineOffLine.OffLine Then
       btnIzmjeni.Enabled = False
       btnBrisi.Enabled = False
       btnNovi.Enabled = False
@@ -419,7 +419,7 @@ Public Class SVNormativiForm
   End Sub
 
   Private Sub Izmjeni()
-    If gOnlineOffLine = 0 Then Return
+    If gOnlineOffLine = OnlineOffLine.OffLine Then Return
 
     Dim s As String = ""
 
@@ -443,7 +443,7 @@ Public Class SVNormativiForm
   End Sub
 
   Private Sub Brisi()
-    If gOnlineOffLine = 0 Then Return
+    If gOnlineOffLine = OnlineOffLine.OffLine Then Return
 
     Dim s As String = ""
     Dim rez As String = ""

@@ -212,7 +212,7 @@ Partial Public Class SVVrsteVozila
 
         ' Runs after the row-count check so offline mode overrides it; printing stays available
         ' offline.
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             btnIzmjeni.Enabled = False
             btnBrisi.Enabled = False
             btnNovi.Enabled = False
@@ -223,7 +223,7 @@ Partial Public Class SVVrsteVozila
     ' ********************************************************************************************************
     Private Sub GView_KeyDown(sender As Object, e As KeyEventArgs) Handles GView.KeyDown
 
-        If gOnlineOffLine = 0 Then Exit Sub
+        If gOnlineOffLine = OnlineOffLine.OffLine Then Exit Sub
 
         Select Case e.KeyCode
 
@@ -238,7 +238,7 @@ Partial Public Class SVVrsteVozila
     End Sub
     Private Sub GView_RowClick(sender As Object, e As RowClickEventArgs) Handles GView.RowClick
 
-        If e.Button = MouseButtons.Left And e.Clicks >= 2 And gOnlineOffLine <> 0 Then
+        If e.Button = MouseButtons.Left And e.Clicks >= 2 And gOnlineOffLine <> OnlineOffLine.OffLine Then
             ' The auto-filter row has a negative handle, so double-clicking it does not open
             ' editing.
             If e.RowHandle >= 0 Then Izmjeni()

@@ -107,7 +107,7 @@ Public Class SitniForm
       End If
       ' Must run after the count-based block, because missing rights or offline mode override it.
       ' Printing stays governed by the row count alone.
-      If GetUser.UserRights(gFirmaGUID).mnuSS < 1 Or gOnlineOffLine = 0 Then
+      If GetUser.UserRights(gFirmaGUID).mnuSS < 1 Or gOnlineOffLine = OnlineOffLine.OffLine Then
          btnIzmjeni.Enabled = False
          btnBrisi.Enabled = False
          btnNovi.Enabled = False

@@ -35,7 +35,7 @@ Public Class ToDoForm
             Me.BeginInvoke(New MethodInvoker(AddressOf PopulateList))
             Exit Sub
         End If
-        If gOnlineOffLine <> 1 Then Exit Sub
+        If gOnlineOffLine <> OnlineOffLine.OnLine Then Exit Sub
         Try
             Dim xws = Klijent()
             Dim ds As DataSet = xws.ToDo_List(gFirmaGUID, ZaKoga)

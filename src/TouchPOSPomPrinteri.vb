@@ -66,7 +66,7 @@ Public Class TouchPOSPomPrinteri
     Private Sub btnSnimi_Click(sender As System.Object, e As System.EventArgs) Handles btnSnimi.Click
 
         ' Saving goes to the server, so it is offered only when gOnlineOffLine is 1.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
 
             Dim myDT As New DataTable("Snimi")
             ' The grid's own bound table is extended and sent, so the rows as edited through

@@ -196,7 +196,7 @@ Public Class classArtikliKategorije
             End If
         End If
 
-        If cacheGrupeArtikala_Tip = 0 Or gOnlineOffLine = 0 Then
+        If cacheGrupeArtikala_Tip = 0 Or gOnlineOffLine = OnlineOffLine.OffLine Then
             cacheGrupeArtikala_Tip = 1
             cacheGrupeArtikala = ReadCacheXML("tblArtGrupe")
             If cacheGrupeArtikala IsNot Nothing Then
@@ -207,7 +207,7 @@ Public Class classArtikliKategorije
             End If
         End If
 
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             cacheGrupeArtikala_Constructed = True
             Exit Sub
         End If

@@ -455,7 +455,7 @@ Public Class classDrzaveKantoniOpcine
         End If
         ' Offline, stop with whatever came from disk; the cache is Nothing here if no file was
         ' found.
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             cacheGradovi_Constructed = True
             Return
         End If
@@ -605,7 +605,7 @@ Public Class classDrzaveKantoniOpcine
                 cacheKantoni_Constructed = False
             End If
         End If
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             cacheKantoni_Constructed = True
             Return
         End If
@@ -730,7 +730,7 @@ Public Class classDrzaveKantoniOpcine
                 cacheDrzave_Constructed = False
             End If
         End If
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             cacheDrzave_Constructed = True
             Return
         End If

@@ -14,7 +14,7 @@ Public Class classEvsazaCard
     ''' therefore leaves the previous caches in place.
     ''' </summary>
     Public Shared Sub QueueKarticeZaRad(Skladiste As Int16)
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim CloudKlubPotrosacaWS As New CloudKlubPotrosaca.CloudKlubPotrosacaClient
             CloudKlubPotrosacaWS.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
             CloudKlubPotrosacaWS.ClientCredentials.UserName.Password = gAutoLoginPassword

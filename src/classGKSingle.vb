@@ -30,7 +30,7 @@ Public Class classGKSingle
     ''' date wins over the passed date.
     ''' </summary>
     Friend Shared Function GetNalogDatum(ByVal _vn As String, ByVal _nalog As String, ByVal Godina As Short, Optional ByVal _datum As Date = #1/1/1905#) As Date
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim client As New CloudGKClient
             client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
             client.ClientCredentials.UserName.Password = gAutoLoginPassword
@@ -65,7 +65,7 @@ Public Class classGKSingle
         GetZadnjiNalog = ""
         'Svaki raèun ima vrstu koja se može mijenjati (Np. privremeni raèun, predraèun, ...) i svaka raèunska operacija vrsta ima neku predefiniranu zadanu vrstu raèuna.
         'Te vrste raèuna se koriste prilikom prijenosa i sl.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim client As New CloudGKClient
             client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
             client.ClientCredentials.UserName.Password = gAutoLoginPassword
@@ -100,7 +100,7 @@ Public Class classGKSingle
     ''' </summary>
     Friend Shared Function ProvjeraDatumaNaloga(ByVal VN As String, ByVal Nalog As String, ByVal GODINA As Short, ByVal kontrolniDatum As Date) As Boolean
         ProvjeraDatumaNaloga = False
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim client As New CloudGKClient
             client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
             client.ClientCredentials.UserName.Password = gAutoLoginPassword
@@ -132,7 +132,7 @@ Public Class classGKSingle
     ''' </summary>
     Friend Shared Function PromjeniDatumNaloga(ByVal VN As String, ByVal Nalog As String, ByVal GODINA As Short, ByVal kontrolniDatum As Date) As String
         PromjeniDatumNaloga = String.Empty
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim client As New CloudGKClient
             client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
             client.ClientCredentials.UserName.Password = gAutoLoginPassword
@@ -168,7 +168,7 @@ Public Class classGKSingle
     ''' </summary>
     Friend Shared Function LoadStavku(ByVal stavkaID As Integer) As DataTable
         LoadStavku = New DataTable("Stavka")
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             'Prebaèeno je složeno te Èitanje jedne stavke je zamjenjeno sa funkcijom Koja puni jedan red
             Dim client As New CloudGKClient
             client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
@@ -222,7 +222,7 @@ Public Class classGKSingle
     ''' </summary>
     Friend Sub DaLiJeVecKnjizenDokument(ByVal BrojDokumenta As String, ByVal DatumDokumenta As Date, ByVal Dobavljac As String)
         Dim poruka As String = String.Empty
-        If gOnlineOffLine = 1 AndAlso BrojDokumenta <> "" Then
+        If gOnlineOffLine = OnlineOffLine.OnLine AndAlso BrojDokumenta <> "" Then
             Dim client As New CloudGKClient
             client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
             client.ClientCredentials.UserName.Password = gAutoLoginPassword

@@ -375,7 +375,7 @@ Public Class classKonta
 
         ' Tip 0 follows an error in the save callback. Either way the cache file is loaded first,
         ' and if it exists the later service call is incremental (Tip 2), not a full reload.
-        If cacheKonta_Tip = 0 Or gOnlineOffLine = 0 Then 'ako dodje do greske ili ako su u ovlini, probaj vuci gorop klasikom, a ne incremental
+        If cacheKonta_Tip = 0 Or gOnlineOffLine = OnlineOffLine.OffLine Then 'ako dodje do greske ili ako su u ovlini, probaj vuci gorop klasikom, a ne incremental
             cacheKonta_Tip = 1
             cacheKonta = ReadCacheXML("tblKonta")
             If cacheKonta IsNot Nothing Then
@@ -389,7 +389,7 @@ Public Class classKonta
 
         ' Offline, nothing is fetched and the flag is set, so the cache holds whatever the file
         ' gave.
-        If gOnlineOffLine = 0 Then 'OFF line rad, nista ne vucemo
+        If gOnlineOffLine = OnlineOffLine.OffLine Then 'OFF line rad, nista ne vucemo
             cacheKonta_Constructed = True
             Exit Sub
         End If

@@ -359,7 +359,7 @@ Public Class classKontakti
     ''' XML cache. Otherwise it is read from that XML file.
     ''' </summary>
     Public Shared Sub QueueKontakti()
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
 
             ' The old cache is dropped before the call, so if the call fails cacheKontakti stays
             ' Nothing.

@@ -282,7 +282,7 @@ Public Class classKursnaLista
                 cacheKursnaLista_Constructed = False
             End If
         End If
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             cacheKursnaLista_Constructed = True
             Exit Sub
         End If

@@ -142,7 +142,7 @@ Public Class classNapomene
             End If
         End If
         ' When offline, the cache stays as loaded and the service is not contacted.
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             cacheNapomene_Constructed = True
             Exit Sub
         End If

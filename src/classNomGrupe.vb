@@ -201,7 +201,7 @@ Public Class classNomGrupe
 #Region "OFFLINE"
         ' Offline, the cache keeps whatever was read from disk, which is Nothing when no file
         ' exists.
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             cacheNomGrupe_Constructed = True
             Exit Sub
         End If

@@ -342,7 +342,7 @@ Public Class classObrJed
             End If
         End If
 
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             cacheObrJed_Constructed = True
             Return
         End If

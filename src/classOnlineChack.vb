@@ -59,15 +59,15 @@ Class classOnlineChack
             Dim status As Int16
             Dim poruka As String
             If verzija Is Nothing Then
-                gOnlineOffLine = 0
+                gOnlineOffLine = OnlineOffLine.OffLine
                 status = 0
                 poruka = "Server Offline | Client Offline"
             ElseIf gOnlineOfflineClient = 1 Then
-                gOnlineOffLine = 1
+                gOnlineOffLine = OnlineOffLine.OnLine
                 status = 1
                 poruka = "Server Online | Client Online"
             Else
-                gOnlineOffLine = 1
+                gOnlineOffLine = OnlineOffLine.OnLine
                 status = 2
                 poruka = "Server Online | Client Offline"
             End If

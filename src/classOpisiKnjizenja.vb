@@ -117,7 +117,7 @@ Public Class classOpisiKnjizenja
             End If
         End If
 
-        If cacheOpisi_Tip = 0 Or gOnlineOffLine = 0 Then
+        If cacheOpisi_Tip = 0 Or gOnlineOffLine = OnlineOffLine.OffLine Then
             cacheOpisi_Tip = 1
             cacheOpisi = ReadCacheXML("tblOpisi")
             If cacheOpisi IsNot Nothing Then
@@ -128,7 +128,7 @@ Public Class classOpisiKnjizenja
             End If
         End If
 
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             cacheOpisi_Constructed = True
             Exit Sub
         End If

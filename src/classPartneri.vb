@@ -780,7 +780,7 @@ Public Class classPartneri
             End If
         End If
 
-        If cachePartneri_Tip = 0 Or gOnlineOffLine = 0 Then
+        If cachePartneri_Tip = 0 Or gOnlineOffLine = OnlineOffLine.OffLine Then
             cachePartneri_Tip = 1
             cachePartneri = ReadCacheXML("tblPartneri")
             If cachePartneri IsNot Nothing Then
@@ -791,7 +791,7 @@ Public Class classPartneri
             End If
         End If
 
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             cachePartneri_Constructed = True
             Exit Sub
         End If

@@ -63,7 +63,7 @@ Public Class classSCHSta
         Dim flagSaved As Boolean = False
 
         ' When gOnlineOffLine is not 1, nothing is loaded and every property keeps its default.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim c As New CloudRM4.CloudRM4Client
             c.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
             c.ClientCredentials.UserName.Password = gAutoLoginPassword

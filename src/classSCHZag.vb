@@ -93,7 +93,7 @@ Public Class classSCHZag
         Dim imeFje As String = ""
 
         ' When gOnlineOffLine is not 1, nothing is loaded and every property keeps its default.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
 
             Dim c As New CloudRM4.CloudRM4Client
             c.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
@@ -282,7 +282,7 @@ Public Class classSCHZag
     ''' </summary>
     Friend Function PopulateTenderiZaFakturuKalkulaciju(naDan As Date, zaPartnera As String, Tip As Byte) As DataTable
         Dim dSet As New DataSet("zaTendere")
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
 
             Dim c As New CloudRM.CloudRMClient
 
@@ -325,7 +325,7 @@ Public Class classSCHZag
         Dim dSet As New DataSet("Grid")
         Dim flagSaved As Boolean = False
         Dim identMsg As String = String.Empty
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
 
             Dim c As New CloudRM4.CloudRM4Client
             c.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
@@ -442,7 +442,7 @@ Public Class classSCHZag
         Dim dSet As New DataSet("Grid")
 
         Dim flagSaved As Boolean = False
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
 
             Dim c As New CloudRM4.CloudRM4Client
             c.ClientCredentials.UserName.UserName = gAutoLoginKorisnik

@@ -353,7 +353,7 @@ Public Class classSSSifrarnik
         End If
 
         ' Offline mode stops here, so the cache holds whatever the XML file gave, or nothing.
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             cacheStalna_Constructed = True
             Return
         End If

@@ -6,7 +6,7 @@ Public Class classSSSingle
     ''' date wins over the passed date.
     ''' </summary>
     Friend Shared Function GetNalogDatum(ByVal _vn As String, ByVal _nalog As String, ByVal Godina As Short, Optional ByVal _datum As Date = #1/1/1905#) As Date
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim client As New CloudGKClient
             client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
             client.ClientCredentials.UserName.Password = gAutoLoginPassword
@@ -46,7 +46,7 @@ Public Class classSSSingle
         GetZadnjiNalog = ""
         'Svaki raèun ima vrstu koja se može mijenjati (Np. privremeni raèun, predraèun, ...) i svaka raèunska operacija vrsta ima neku predefiniranu zadanu vrstu raèuna.
         'Te vrste raèuna se koriste prilikom prijenosa i sl.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim client As New CloudGKClient
             client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
             client.ClientCredentials.UserName.Password = gAutoLoginPassword
@@ -86,7 +86,7 @@ Public Class classSSSingle
     ''' </summary>
     Friend Shared Function ProvjeraDatumaNaloga(ByVal VN As String, ByVal Nalog As String, ByVal GODINA As Short, ByVal kontrolniDatum As Date) As Boolean
         ProvjeraDatumaNaloga = False
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim client As New CloudGKClient
             client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
             client.ClientCredentials.UserName.Password = gAutoLoginPassword
@@ -124,7 +124,7 @@ Public Class classSSSingle
     ''' </summary>
     Friend Shared Function PromjeniDatumNaloga(ByVal VN As String, ByVal Nalog As String, ByVal GODINA As Short, ByVal kontrolniDatum As Date) As String
         PromjeniDatumNaloga = String.Empty
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim client As New CloudGKClient
             client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
             client.ClientCredentials.UserName.Password = gAutoLoginPassword
@@ -163,7 +163,7 @@ Public Class classSSSingle
     ''' </summary>
     Friend Shared Function LoadStavku(ByVal stavkaID As Integer) As DataTable
         LoadStavku = New DataTable("Stavka")
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             'Prebaèeno je složeno te Èitanje jedne stavke je zamjenjeno sa funkcijom Koja puni jedan red
             Dim client As New CloudGKClient
             client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
@@ -201,7 +201,7 @@ Public Class classSSSingle
     ''' </summary>
     Friend Shared Function Snimi(ByVal isNew As Boolean, ByVal drow As DataRow) As Boolean
         Snimi = True
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim WCFDelegat As New CloudGKClient
             WCFDelegat.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
             WCFDelegat.ClientCredentials.UserName.Password = gAutoLoginPassword

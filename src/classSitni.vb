@@ -101,7 +101,7 @@ Public Class classSitni
             End If
         End If
 
-        If cacheSitni_Tip = 0 Or gOnlineOffLine = 0 Then
+        If cacheSitni_Tip = 0 Or gOnlineOffLine = OnlineOffLine.OffLine Then
             cacheSitni_Tip = 1
             cacheSitni = ReadCacheXML("tblSitni")
             If cacheSitni IsNot Nothing Then
@@ -112,7 +112,7 @@ Public Class classSitni
             End If
         End If
 
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             cacheSitni_Constructed = True
             Exit Sub
         End If

@@ -320,7 +320,7 @@ Public Class classSklad
             End If
         End If
 
-        If cacheSklad_Tip = 0 Or gOnlineOffLine = 0 Then
+        If cacheSklad_Tip = 0 Or gOnlineOffLine = OnlineOffLine.OffLine Then
             cacheSklad_Tip = 1
             cacheSklad = ReadCacheXML("tblSklad")
             If cacheSklad IsNot Nothing Then
@@ -331,7 +331,7 @@ Public Class classSklad
             End If
         End If
 
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             cacheSklad_Constructed = True
             Exit Sub
         End If
@@ -468,7 +468,7 @@ Public Class classSklad
             End If
         End If
 
-        If cacheSkladUserRights_Tip = 0 Or gOnlineOffLine = 0 Then
+        If cacheSkladUserRights_Tip = 0 Or gOnlineOffLine = OnlineOffLine.OffLine Then
             cacheSkladUserRights_Tip = 1
             cacheSkladUserRights = ReadCacheXML("tblSkladUserRights")
             If cacheSkladUserRights IsNot Nothing Then
@@ -479,7 +479,7 @@ Public Class classSklad
             End If
         End If
 
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             cacheSkladUserRights_Constructed = True
             Exit Sub
         End If
@@ -616,7 +616,7 @@ Public Class classSklad
             End If
         End If
 
-        If cacheSkladPOS_Tip = 0 Or gOnlineOffLine = 0 Then
+        If cacheSkladPOS_Tip = 0 Or gOnlineOffLine = OnlineOffLine.OffLine Then
             cacheSkladPOS_Tip = 1
             cacheSkladPOS = ReadCacheXML("tblSkladPOS")
             If cacheSkladPOS IsNot Nothing Then
@@ -627,7 +627,7 @@ Public Class classSklad
             End If
         End If
 
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             cacheSkladPOS_Constructed = True
             Exit Sub
         End If
@@ -764,7 +764,7 @@ Public Class classSklad
             End If
         End If
 
-        If cacheSkladKasaGrupaPrint_Tip = 0 Or gOnlineOffLine = 0 Then
+        If cacheSkladKasaGrupaPrint_Tip = 0 Or gOnlineOffLine = OnlineOffLine.OffLine Then
             cacheSkladKasaGrupaPrint_Tip = 1
             cacheSkladKasaGrupaPrint = ReadCacheXML("tblSkladKasaGrupaPrint")
             If cacheSkladKasaGrupaPrint IsNot Nothing Then
@@ -775,7 +775,7 @@ Public Class classSklad
             End If
         End If
 
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             cacheSkladKasaGrupaPrint_Constructed = True
             Exit Sub
         End If

@@ -225,7 +225,7 @@ Public Class classTarife
         End If
 
         ' Offline, the copy from disk is used as it is and the server is not asked.
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             cacheTarife_Constructed = True
             Return
         End If

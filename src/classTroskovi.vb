@@ -184,7 +184,7 @@ Public Class classTroskovi
             End If
         End If
 
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             cacheTroskovi_Constructed = True
             Return
         End If

@@ -110,7 +110,7 @@ Public Class classVauceri
         Dim cachoVauceri As New DataSet("VauceriZag")
 
         ' The service is called only in online mode (1); any other value skips the call entirely.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Try
                 cachoVauceri = objRemote_service.Vauceri_PopulateGridZag(gFirmaGUID)
                 objRemote_service.Close()
@@ -142,7 +142,7 @@ Public Class classVauceri
         objRemote_service.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRMServisi4"))
         Dim cachoVauceri As New DataSet("VauceriSta")
 
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Try
                 cachoVauceri = objRemote_service.Vauceri_PopulateGridSta(gFirmaGUID, ZagID)
                 objRemote_service.Close()
@@ -172,7 +172,7 @@ Public Class classVauceri
         objRemote_service.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRMServisi4"))
         Dim cachoVauceri As New DataSet("Zaglavlje")
 
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Try
                 cachoVauceri = objRemote_service.Vauceri_LoadZaglavlje(gFirmaGUID, zagID)
                 objRemote_service.Close()
@@ -202,7 +202,7 @@ Public Class classVauceri
         objRemote_service.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRMServisi4"))
         Dim cachoVauceri As New DataSet("Stavka")
 
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Try
                 cachoVauceri = objRemote_service.Vauceri_LoadStavku(gFirmaGUID, staID)
                 objRemote_service.Close()
@@ -234,7 +234,7 @@ Public Class classVauceri
         objRemote_service.ClientCredentials.UserName.Password = gAutoLoginPassword
         objRemote_service.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRMServisi4"))
 
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Try
                 BrisiZaglavlje = objRemote_service.Vauceri_BrisiZaglavlje(gFirmaGUID, zagID)
                 objRemote_service.Close()
@@ -259,7 +259,7 @@ Public Class classVauceri
         objRemote_service.ClientCredentials.UserName.Password = gAutoLoginPassword
         objRemote_service.Endpoint.Address = New System.ServiceModel.EndpointAddress(Get_BL_Service_URI("CloudRMServisi4"))
 
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Try
                 BrisiStavku = objRemote_service.Vauceri_BrisiStavku(gFirmaGUID, staID)
                 objRemote_service.Close()

@@ -265,7 +265,7 @@ Public Class classVrsteNaloga
 
         ' When gOnlineOffLine is 0, the cache is marked built with whatever was read and the
         ' server is not called.
-        If gOnlineOffLine = 0 Then cacheVrsteNaloga_Constructed = True : Exit Sub
+        If gOnlineOffLine = OnlineOffLine.OffLine Then cacheVrsteNaloga_Constructed = True : Exit Sub
 
         Dim d As Date = Nothing
         If cacheVrsteNaloga_Tip = 2 Then

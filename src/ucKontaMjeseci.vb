@@ -23,7 +23,7 @@ Public Class ucKontaMjeseci
 
     ''' <summary>Loads the accounts given (comma-separated codes) for the last months given.</summary>
     Friend Sub PopulateKonta()
-        If gOnlineOffLine <> 1 Then Exit Sub
+        If gOnlineOffLine <> OnlineOffLine.OnLine Then Exit Sub
         Dim poruka As String = String.Empty
         Try
             Dim xws As New CloudDashboard.CloudDashboardClient

@@ -14,7 +14,7 @@ Public Class ucRacuni
     End Sub
 
     Private Sub PopulateRacuni()
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             wSVC = New CloudDashboardClient
             wSVC.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
             wSVC.ClientCredentials.UserName.Password = gAutoLoginPassword

@@ -20,7 +20,7 @@ Public Class ucToDo
     End Sub
 
     Friend Sub PopulateToDo()
-        If gOnlineOffLine <> 1 Then Exit Sub
+        If gOnlineOffLine <> OnlineOffLine.OnLine Then Exit Sub
         Try
             Dim xws As New CloudDashboard.CloudDashboardClient
             xws.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
