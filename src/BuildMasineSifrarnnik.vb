@@ -343,7 +343,7 @@ Public Class BuildMasineSifrarnnik
 
         ShowYesNo(LR(2362, -1) & " " & guid, "", LR(21, -1), False)
         ' ShowYesNo returns the answer through gYesNo. A value of 0 stops the delete.
-        If gYesNo = 0 Then Exit Sub
+        If gYesNo = ENUM_YES_NO.NO Then Exit Sub
 
         Dim strError As String = String.Empty
         Dim myServiceLine As New CloudBuild.CloudBuildClient

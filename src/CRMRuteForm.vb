@@ -490,7 +490,7 @@ Public Class CRMRuteForm
                     ShowYesNo(LR(2362, -1) & " " & CStr(FC) & " - " & Me.gvZag.GetRowCellValue(gvZag.FocusedRowHandle, colKomercijalistIme), "", LR(21, -1), False)
 
                     ' gYesNo 0 means the user declined the confirmation.
-                    If gYesNo = 0 Then
+                    If gYesNo = ENUM_YES_NO.NO Then
                         Exit Sub
                     End If
 

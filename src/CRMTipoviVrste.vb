@@ -188,7 +188,7 @@ Public Class CRMTipoviVrste
         If id <> 0 Then
             ShowYesNo(LR(2362, -1) & " " & id & " - " & GVVrste.GetRowCellValue(GVVrste.FocusedRowHandle, colVR_NAZIV), "", LR(21, -1), False)
             ' 0 means the user answered No.
-            If gYesNo = 0 Then Exit Sub
+            If gYesNo = ENUM_YES_NO.NO Then Exit Sub
 
             focused = GVVrste.FocusedRowHandle
 

@@ -495,7 +495,7 @@ Public Class ExtraPrintForm
 
                     ' gYesNo is 0 when the user declines.
                     Call ShowYesNo(LR(2362, -1) & " " & StavkaID & " - " & GView.GetRowCellValue(GView.FocusedRowHandle, col_ART_NAZIV), "", LR(21, -1), False)
-                    If gYesNo = 0 Then Exit Sub
+                    If gYesNo = ENUM_YES_NO.NO Then Exit Sub
 
                     RowHandle = GView.FocusedRowHandle
 

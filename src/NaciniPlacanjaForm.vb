@@ -318,7 +318,7 @@ Public Class NaciniPlacanjaForm
             ' the delete, and myMessage stays empty.
             If (myID) Then
                 Call ShowYesNo(LR(2362, -1) & " " & CStr(myID) & " - " & GView.GetRowCellValue(GView.FocusedRowHandle, colNP_NAZIV), "", LR(21, -1), False)
-                If (gYesNo = 0) Then Exit Sub
+                If (gYesNo = ENUM_YES_NO.NO) Then Exit Sub
                 myRowIndex = GView.FocusedRowHandle
                 myMessage = classNaciniPlacanja.Brisi(myID)
             End If

@@ -389,7 +389,7 @@ Public Class ObrJedForm
         If myOJID <> "" Then
             Call ShowYesNo(LR(2362, -1) & " " & myOJID & " - " & GView.GetRowCellValue(GView.FocusedRowHandle, colOJ_NAZIV), "", LR(21, -1), False)
             ' ShowYesNo leaves the answer in gYesNo, and 0 means No.
-            If gYesNo = 0 Then Exit Sub
+            If gYesNo = ENUM_YES_NO.NO Then Exit Sub
             myRowIndex = GView.FocusedRowHandle
             success = classObrJed.Brisi(myOJID)
         End If

@@ -108,7 +108,7 @@ Public Class RMPovratNalogaForm
         Dim dr As DataRow = IzabraniNalog()
         If dr Is Nothing Then Exit Sub
         ShowYesNo(LR(489, -1) & ": " & NullToPrazno(dr("VN")) & "-" & NullToPrazno(dr("NALOG")), "?")
-        If gYesNo <> 1 Then Exit Sub
+        If gYesNo <> ENUM_YES_NO.YES Then Exit Sub
 
         Dim odgovor As Integer = 0
         Dim poruka As String = ""

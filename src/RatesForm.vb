@@ -385,7 +385,7 @@ Public Class RatesForm
             If MyID = 0 Then Exit Sub
             ShowYesNo(LR(2362, -1), myName, LR(21, -1), False) ' "Želite li obrisati stavku?") 
             ' ShowYesNo reports the answer through gYesNo; 0 means No.
-            If gYesNo = 0 Then Exit Sub
+            If gYesNo = ENUM_YES_NO.NO Then Exit Sub
             myRowIndex = GView.FocusedRowHandle
             Dim sqlClient As New CloudHotelClient
             sqlClient.ClientCredentials.UserName.UserName = gAutoLoginKorisnik                                 ' AUTENTIFIKACIJA user-a 

@@ -107,7 +107,7 @@ Public Class RealCijeneForm
             Return True
         End If
         ShowYesNo(LR(2362, -1) & " " & NullToPrazno(Red(0)), "", LR(21, -1), False)
-        If gYesNo = 0 Then Return False
+        If gYesNo = ENUM_YES_NO.NO Then Return False
         Dim vrati As String
         Try
             Dim xws = Klijent()

@@ -331,7 +331,7 @@ Public Class RealObjektiForm
         ShowYesNo(LR(1469, -1), "", LR(21, -1), False)
 
         ' ShowYesNo reports the answer through gYesNo; any non-zero value goes ahead.
-        If gYesNo <> 0 Then
+        If gYesNo <> ENUM_YES_NO.NO Then
             If myID <> "" Then
                 ObjektiToDelete = classRealObjekti.Brisi(myID)
             End If

@@ -577,7 +577,7 @@ Public Class SSInventura
         If Me.cboGodina.EditValue = "Dnevnik" Then
             ' ShowYesNo leaves its answer in gYesNo, and any nonzero value counts as confirmation.
             ShowYesNo(LR(2362, -1), GVZag.GetFocusedRowCellValue(Me.colIZ_DOK), "lorneTra EDI", False)
-            If gYesNo <> 0 Then
+            If gYesNo <> ENUM_YES_NO.NO Then
 
                 Dim Ws As New CloudSifrarnici.CloudSifrarniciClient
                 Dim myMsg As String = ""
@@ -612,7 +612,7 @@ Public Class SSInventura
     Private Sub DeleteSta()
         If Me.cboGodina.EditValue = "Dnevnik" Then
             ShowYesNo(LR(2362, -1), GVSta.GetFocusedRowCellValue(Me.colIS_SIFRA), "lorneTra EDI", False)
-            If gYesNo <> 0 Then
+            If gYesNo <> ENUM_YES_NO.NO Then
 
                 Dim Ws As New CloudSifrarnici.CloudSifrarniciClient
                 Dim myMsg As String = ""

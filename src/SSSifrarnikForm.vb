@@ -84,7 +84,7 @@ Public Class SSSifrarnikForm
         Dim red As DataRow = GVLista.GetFocusedDataRow
         If red Is Nothing Then Exit Sub
         ShowYesNo(LR(2362, -1) & " " & NullToPrazno(red("SS_SIFRA")) & " - " & NullToPrazno(red("SS_NAZIV")), "", LR(21, -1), False)
-        If gYesNo <> 1 Then Exit Sub
+        If gYesNo <> ENUM_YES_NO.YES Then Exit Sub
         classSSSifrarnik.Brisi(NullToPrazno(red("SS_SIFRA")))
     End Sub
 

@@ -542,7 +542,7 @@ Public Class SSSingleForm
         ' changes the stored order's date to the entered one before saving.
         If classSSSingle.ProvjeraDatumaNaloga(LookUpVN.EditValue, txtBrojNaloga.Text, gUserGodina, CDate(deDatumNaloga.Text)) Then
             ShowYesNo(LR(448, -1), LR(449, -1), LR(21, -1), False)
-            If gYesNo = 0 Then
+            If gYesNo = ENUM_YES_NO.NO Then
                 deDatumNaloga.Focus()
                 Return 0
             Else

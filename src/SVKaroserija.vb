@@ -333,7 +333,7 @@ Public Class SVKaroserija
 
         If Not ID = 0 Then
             ShowYesNo(LR(2362, -1) & " " & GView.GetFocusedRowCellValue(colOB_NAZIV) & "?", "", LR(21, -1), False)
-            If gYesNo <> 0 Then
+            If gYesNo <> ENUM_YES_NO.NO Then
                 Rez = classServisiVozila.Karoserija_Brisi(ID)
                 ' An empty result means the delete succeeded. Any other text is shown as a
                 ' warning, and the grid is not reloaded.

@@ -316,7 +316,7 @@ Public Class SVMarkeVozila
         If sID = "" Then GoTo IzlaziIzSuba
         ShowYesNo(LR(2362, -1) & " " & sID & " - " & GVMarke.GetRowCellValue(GVMarke.FocusedRowHandle, colMV_NAZIV), "", LR(21, -1), False)
         ' Answering No exits without reloading, so the lists stay as they are.
-        If gYesNo = 0 Then Exit Sub
+        If gYesNo = ENUM_YES_NO.NO Then Exit Sub
 
         Dim nRed As Integer = GVMarke.FocusedRowHandle
 
@@ -340,7 +340,7 @@ IzlaziIzSuba:
         Dim sID As String = GVTipovi.GetRowCellValue(GVTipovi.FocusedRowHandle, colTV_ID)
         If sID = "" Then GoTo IzlaziIzSuba
         ShowYesNo(LR(2362, -1) & " " & sID & " - " & GVTipovi.GetRowCellValue(GVTipovi.FocusedRowHandle, colTV_NAZIV), "", LR(21, -1), False)
-        If gYesNo = 0 Then Exit Sub
+        If gYesNo = ENUM_YES_NO.NO Then Exit Sub
 
         Dim nRed As Integer = GVTipovi.FocusedRowHandle
 
@@ -362,7 +362,7 @@ IzlaziIzSuba:
         Dim sID As String = GVModeli.GetRowCellValue(GVModeli.FocusedRowHandle, colMO_ID)
         If sID = "" Then GoTo IzlaziIzSuba
         ShowYesNo(LR(2362, -1) & " " & sID & " - " & GVModeli.GetRowCellValue(GVModeli.FocusedRowHandle, colMO_NAZIV), "", LR(21, -1), False)
-        If gYesNo = 0 Then Exit Sub
+        If gYesNo = ENUM_YES_NO.NO Then Exit Sub
 
         Dim nRed As Integer = GVModeli.FocusedRowHandle
 

@@ -92,7 +92,7 @@ Public Class SVNaloziForm
     Private Sub btnBrisiNalog_Click(sender As Object, e As EventArgs) Handles btnBrisiNalog.Click
         If ZagID = 0 Then Exit Sub
         ShowYesNo(LR(2362, -1) & " " & NullToPrazno(GVZag.GetFocusedRowCellValue(colSEZ_BROJ)), "", LR(21, -1), False)
-        If gYesNo <> 1 Then Exit Sub
+        If gYesNo <> ENUM_YES_NO.YES Then Exit Sub
         classServisiVozila.Nalozi_BrisiZag(ZagID)
         PopulateGridZag()
     End Sub
@@ -171,7 +171,7 @@ Public Class SVNaloziForm
         Dim id As Integer = CInt(NullToNula(GVSta.GetFocusedRowCellValue(colSES_ID)))
         If id = 0 Then Exit Sub
         ShowYesNo(LR(2362, -1) & " " & NullToPrazno(GVSta.GetFocusedRowCellValue(colSES_SIFRA)), "", LR(21, -1), False)
-        If gYesNo <> 1 Then Exit Sub
+        If gYesNo <> ENUM_YES_NO.YES Then Exit Sub
         classServisiVozila.Nalozi_BrisiSta(id)
         PopulateGridSta()
     End Sub

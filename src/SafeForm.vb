@@ -117,7 +117,7 @@ Public Class SafeForm
         If Red Is Nothing Then Return False
         Dim ID As Integer = CInt(NullToNula(Polje(Red, "SAF_ID", "ID")))
         ShowYesNo(LR(2362, -1) & " " & ID, "", LR(21, -1), False)
-        If gYesNo = 0 Then Return False
+        If gYesNo = ENUM_YES_NO.NO Then Return False
         Dim vrati As String
         Try
             Dim xws = Klijent()

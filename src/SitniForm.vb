@@ -293,7 +293,7 @@ Public Class SitniForm
       If Sifra <> "" Then
          ShowYesNo(modPomocneFunkcije.LR(2362, -1) & " " & Sifra & " - " & GView.GetRowCellValue(GView.FocusedRowHandle, colSI_NAZIV), "", modPomocneFunkcije.LR(21, -1), False)
          ' A value of 0 means the user declined.
-         If gYesNo = 0 Then Exit Sub
+         If gYesNo = ENUM_YES_NO.NO Then Exit Sub
          myRowIndex = GView.FocusedRowHandle
          OK = classSitni.Brisi(Sifra)
       End If

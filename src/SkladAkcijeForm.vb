@@ -120,7 +120,7 @@ Public Class SkladAkcijeForm
             Exit Sub
         End If
         ShowYesNo(LR(2362, -1) & " " & NullToPrazno(dr(0)), "", LR(21, -1), False)
-        If gYesNo <> 1 Then Exit Sub
+        If gYesNo <> ENUM_YES_NO.YES Then Exit Sub
         Try
             Dim ws As CloudArtikli.CloudArtikliClient = Klijent()
             Dim sMess As String = ws.Brisi_SkladAkcija(gFirmaGUID, CInt(dr(0)))

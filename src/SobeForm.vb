@@ -133,7 +133,7 @@ Public Class SobeForm
         If Red Is Nothing Then Return False
         Dim ID As Integer = CInt(NullToNula(Polje(Red, "SOB_ID", "ID")))
         ShowYesNo(LR(2362, -1) & " " & NullToPrazno(Polje(Red, "SOB_BROJ", "Broj")), "", LR(21, -1), False)
-        If gYesNo = 0 Then Return False
+        If gYesNo = ENUM_YES_NO.NO Then Return False
         Dim vrati As String
         Try
             Dim xws = Klijent()

@@ -106,7 +106,7 @@ Public Class SobeTipoviForm
         If Red Is Nothing Then Return False
         Dim ID As String = NullToPrazno(Polje(Red, 0))
         ShowYesNo(LR(2362, -1) & " " & ID & " - " & NullToPrazno(Polje(Red, 1)), "", LR(21, -1), False)
-        If gYesNo = 0 Then Return False
+        If gYesNo = ENUM_YES_NO.NO Then Return False
         Dim vrati As String
         Try
             Dim xws = Klijent()

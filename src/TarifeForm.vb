@@ -83,7 +83,7 @@ Public Class TarifeForm
         Dim red As DataRow = GVLista.GetFocusedDataRow
         If red Is Nothing Then Exit Sub
         ShowYesNo(LR(2362, -1) & " " & NullToPrazno(red("TAR_BROJ")) & " - " & NullToPrazno(red("TAR_NAZIV")), "", LR(21, -1), False)
-        If gYesNo <> 1 Then Exit Sub
+        If gYesNo <> ENUM_YES_NO.YES Then Exit Sub
         classTarife.Brisi(NullToPrazno(red("TAR_BROJ")))
     End Sub
 

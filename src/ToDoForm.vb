@@ -86,7 +86,7 @@ Public Class ToDoForm
         Dim red As DataRow = GView.GetFocusedDataRow
         If red Is Nothing Then Exit Sub
         ShowYesNo(LR(2362, -1) & " " & NullToPrazno(GView.GetFocusedRowCellValue("Opis")) & "?", "", LR(21, -1), False)
-        If gYesNo <> 1 Then Exit Sub
+        If gYesNo <> ENUM_YES_NO.YES Then Exit Sub
         Dim dt As DataTable = red.Table.Clone
         dt.ImportRow(red)
         Dim ds As New DataSet

@@ -37,7 +37,7 @@ Public Class TouchPOSAdminForm
             Return False
         End If
         ShowYesNo(btnKrajSmjene.Text & " " & trenutnaSmjena & "?", "", Me.Text, True)
-        If gYesNo = 0 Then Return False
+        If gYesNo = ENUM_YES_NO.NO Then Return False
         classPOSKasa.POS_KrajSmjene(GetKasa.Skladiste, GetKasa.Kasa, SmjenaNaNivouProdavnice)
         If SetResponseZatvaranjeSmjeneCallback IsNot Nothing Then SetResponseZatvaranjeSmjeneCallback.Invoke(1)
         Me.DialogResult = DialogResult.OK

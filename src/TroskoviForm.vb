@@ -85,7 +85,7 @@ Public Class TroskoviForm
         Dim red As DataRow = GVLista.GetFocusedDataRow
         If red Is Nothing Then Exit Sub
         ShowYesNo(LR(2362, -1) & " " & NullToPrazno(red("TRO_ID")) & " - " & NullToPrazno(red("TRO_NAZIV")), "", LR(21, -1), False)
-        If gYesNo <> 1 Then Exit Sub
+        If gYesNo <> ENUM_YES_NO.YES Then Exit Sub
         Dim poruka As String = classTroskovi.Brisi(CInt(NullToNula(red("TRO_ID"))))
         If Not String.IsNullOrWhiteSpace(poruka) Then WarningMessage(poruka)
     End Sub

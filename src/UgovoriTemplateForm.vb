@@ -244,7 +244,7 @@ Public Class UgovoriTemplateForm
         If myID > 0 Then
             ShowYesNo(LR(2362) & " " & myID & " - " & GView.GetRowCellValue(GView.FocusedRowHandle, colUT_NAZIV), "", LR(21), False)
             ' gYesNo = 0 means the user declined.
-            If gYesNo = 0 Then Exit Sub
+            If gYesNo = ENUM_YES_NO.NO Then Exit Sub
             myRowIndex = GView.FocusedRowHandle
             Dim ds As New DataSet
             Dim cl As New CloudAlati.CloudAlatiClient

@@ -74,7 +74,7 @@ Public Class VrstaDjelatnostiForm
         Dim red As DataRow = GVLista.GetFocusedDataRow
         If red Is Nothing OrElse red.Table.Columns.Count = 0 Then Exit Sub
         ShowYesNo(LR(2362, -1) & " " & NullToPrazno(red(If(red.Table.Columns.Count > 1, 1, 0))) & "?", "", LR(21, -1), False)
-        If gYesNo <> 1 Then Exit Sub
+        If gYesNo <> ENUM_YES_NO.YES Then Exit Sub
         If If(Izvedbe, classVrstaIzvedbe.Brisi(CInt(NullToNula(red(0)))), classVrsteDjelatnosti.Brisi(CInt(NullToNula(red(0))))) Then PopulateGrid()
     End Sub
 

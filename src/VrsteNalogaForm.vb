@@ -76,7 +76,7 @@ Public Class VrsteNalogaForm
         Dim red As DataRow = GVLista.GetFocusedDataRow
         If red Is Nothing Then Exit Sub
         ShowYesNo(LR(2362, -1) & " " & NullToPrazno(red("VN")) & " - " & NullToPrazno(red("VN_NAZIV")), "", LR(21, -1), False)
-        If gYesNo <> 1 Then Exit Sub
+        If gYesNo <> ENUM_YES_NO.YES Then Exit Sub
         Dim poruka As String = classVrsteNaloga.Brisi(NullToPrazno(red("VN")))
         If Not String.IsNullOrWhiteSpace(poruka) Then WarningMessage(poruka)
     End Sub

@@ -532,7 +532,7 @@ Public Class ZadrugeForm
         End If
 
         ' ShowYesNo leaves the answer in gYesNo. Any non-zero value goes on to delete.
-        If gYesNo <> 0 Then
+        If gYesNo <> ENUM_YES_NO.NO Then
             selectedRowHandles = GVSta.GetSelectedRows()
             For Each red As DataRow In Array.ConvertAll(selectedRowHandles, Function(h As Integer) GVSta.GetDataRow(h))
                 dtSta.Rows.Remove(red)

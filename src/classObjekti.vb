@@ -187,7 +187,7 @@ Public Class classObjekti
         Call ShowYesNo(LR(2362, -1) & " " & myOBJ_ID & " - " & myOBJ_NAZIV, "", LR(21, -1), False)
         ' gYesNo is set by ShowYesNo. A value of 0 means the user refused, and no service call is
         ' made.
-        If gYesNo = 0 Then Return "necu"
+        If gYesNo = ENUM_YES_NO.NO Then Return "necu"
 
         Dim client As New LineWin.CloudHotel.CloudHotelClient
 

@@ -9,7 +9,7 @@ Public Class classPutniVozilaTeretni
 
         Call ShowYesNo(String.Format("{0} {1} {2}", LR(2362, -1), Broj, Datum), "", LR(21, -1), False)
 
-        If gYesNo = 0 Then
+        If gYesNo = ENUM_YES_NO.NO Then
             sRez = "Necu"
             Return sRez
         End If
