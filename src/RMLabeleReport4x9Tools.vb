@@ -118,10 +118,10 @@ Public Class RMLabeleReport4x9Tools
                     ukupno = ds.Tables(0).Rows(i)("RMS_ULAZ") + ds.Tables(0).Rows(i)("RMS_IZLAZ")
                     ' Dividing gives a Double, which is rounded up. With 5 units and a package of 2
                     ' that is 2.5, so 3 labels; with 7 units it is 3.5, so 4 labels.
-                    Dim zzz As Integer = CInt(Math.Ceiling(ukupno / ds.Tables(0).Rows(i)("ART_PAKOVANJE")))
+                    Dim brojLabela As Integer = CInt(Math.Ceiling(ukupno / ds.Tables(0).Rows(i)("ART_PAKOVANJE")))
                     ' The original row is the first label, so counting starts at 2. A count of 1
                     ' or less adds nothing.
-                    For j As Integer = 2 To zzz Step 1
+                    For j As Integer = 2 To brojLabela Step 1
                         ds.Tables(0).ImportRow(ds.Tables(0).Rows(i))
                     Next
                 End If
