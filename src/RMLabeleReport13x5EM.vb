@@ -43,21 +43,21 @@ Public Class RMLabeleReport13x5EM
                 Exit Sub
             End Try
         Else
-            Dim ImperativDS As New DataSet("DS")
+            Dim dsTemp As New DataSet("DS")
             Try
 
 
-                Dim ImperativDT As New DataTable
+                Dim dtTemp As New DataTable
 
-                ImperativDT = DT.Copy
+                dtTemp = DT.Copy
 
-                ImperativDT.TableName = "DT"
-                ImperativDS.Tables.Add(ImperativDT)
+                dtTemp.TableName = "DT"
+                dsTemp.Tables.Add(dtTemp)
 
-                ds = CloudRmUsluga.PrintReports_Labele(gFirmaGUID, ImperativDS, Sklad, VS, ERR) '******************************
+                ds = CloudRmUsluga.PrintReports_Labele(gFirmaGUID, dsTemp, Sklad, VS, ERR) '******************************
 
                 CloudRmUsluga.Close()
-                ImperativDS.Dispose()
+                dsTemp.Dispose()
 
                 If Not String.IsNullOrEmpty(ERR) Then
                     WarningMessage(ERR)
@@ -65,7 +65,7 @@ Public Class RMLabeleReport13x5EM
                 End If
             Catch ex As Exception
                 CloudRmUsluga.Abort()
-                ImperativDS.Dispose()
+                dsTemp.Dispose()
                 GlobalServiceMessage("RMLabeleReport3x7", ex.ToString)
                 Exit Sub
             End Try
