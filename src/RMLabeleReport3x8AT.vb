@@ -140,7 +140,7 @@ Public Class RMLabeleReport3x8AT
       Next i
     End If
 
-    Dim Colicina As Integer
+    Dim Kolicina As Integer
 
     ' Label count is the quantity divided by package size, with zero treated as 1. Example: 24
     ' received in packages of 6 gives 4 labels, the original row plus 3 copies.
@@ -152,9 +152,9 @@ Public Class RMLabeleReport3x8AT
           If ds.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 0 Then
             ds.Tables(0).Rows(i).Item("ART_PAKOVANJE") = 1
           End If
-          Colicina = CInt(Math.Ceiling(CInt(ds.Tables(0).Rows(i).Item("RMS_ULAZ") + ds.Tables(0).Rows(i).Item("RMS_IZLAZ")) / ds.Tables(0).Rows(i).Item("ART_PAKOVANJE")))
+          Kolicina = CInt(Math.Ceiling(CInt(ds.Tables(0).Rows(i).Item("RMS_ULAZ") + ds.Tables(0).Rows(i).Item("RMS_IZLAZ")) / ds.Tables(0).Rows(i).Item("ART_PAKOVANJE")))
           ' The row itself is the first label, so a count of 1 or less adds nothing.
-          For j = 2 To Colicina
+          For j = 2 To Kolicina
             ds.Tables(0).ImportRow(ds.Tables(0).Rows(i))
           Next j
         End If
@@ -166,15 +166,15 @@ Public Class RMLabeleReport3x8AT
         For i = 0 To ds.Tables(0).Rows.Count - 1
           If VD = 72 Then
             If CInt(ds.Tables(0).Rows(i).Item("RMS_ZAVISNI_NIV")) > 0 Then
-              Colicina = ds.Tables(0).Rows(i).Item("RMS_ZAVISNI_NIV")
-              For j = 2 To Colicina
+              Kolicina = ds.Tables(0).Rows(i).Item("RMS_ZAVISNI_NIV")
+              For j = 2 To Kolicina
                 ds.Tables(0).ImportRow(ds.Tables(0).Rows(i))
               Next j
             End If
           Else
             If ds.Tables(0).Rows(i).Item("RMS_ULAZ") + ds.Tables(0).Rows(i).Item("RMS_IZLAZ") <> 0 Then
-              Colicina = (ds.Tables(0).Rows(i).Item("RMS_ULAZ") + ds.Tables(0).Rows(i).Item("RMS_IZLAZ"))
-              For j = 2 To Colicina
+              Kolicina = (ds.Tables(0).Rows(i).Item("RMS_ULAZ") + ds.Tables(0).Rows(i).Item("RMS_IZLAZ"))
+              For j = 2 To Kolicina
                 ds.Tables(0).ImportRow(ds.Tables(0).Rows(i))
               Next j
             End If
