@@ -63,7 +63,7 @@ Public Class SSUpitnaPopisiForm
         End If
 
         Dim intID As Short = CShort(RadioGrupa.EditValue)
-        If cePoDatumuNaloga.Checked Then intID += CInt(32)
+        If cePoDatumuNaloga.Checked Then intID += 32
 
         ' The report gets the selected option number as its group code, along with the cut-off
         ' date, the sub-group text and both check boxes.
