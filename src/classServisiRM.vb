@@ -675,7 +675,7 @@ Public Class classServisiRM
         Dim sOdgovor As String = String.Empty
         Dim client As CloudRMServisi.CloudRMServisiClient = Servisi()
         Try
-            dt = client.Tenderi_PopulateGridZag(gFirmaGUID, Godina, String.Empty, 0, 0, Tip, CStr(GetUser.UserID.ToString), sOdgovor)
+            dt = client.Tenderi_PopulateGridZag(gFirmaGUID, Godina, String.Empty, 0, 0, Tip, GetUser.UserID.ToString, sOdgovor)
             client.Close()
         Catch ex As Exception
             client.Abort()
