@@ -40,10 +40,9 @@ Public Class RMArtikalInfoProdajaNabavkaMjeseci
         memoInfoArtikla.Text = String.Empty
 
         Dim stbuilder As New System.Text.StringBuilder
-        'task 2301,Dorade grafickog izgleda prijema
+        'Dorade grafickog izgleda prijema
         'Pregled artikla-prodajanabavka, u slucaju da u atributu
         'Robni krediti ima zadovoljenje uvjeta sortiranja po oznaka-broj + lpad(datum,'yyyymmdd') prikazuju se iste stavke dva puta u prodaji i nabavci. Na slici se dva puta vidi prodajnabavka+lpad(datum,'yyyymmdd')=101999925-20141210
-        'USER STORY 4527, VERIFICIRAN OK 27.10.2015
         Dim Dva As DataView
         Dim tblDva As DataTable
         Dim Tri As DataView
