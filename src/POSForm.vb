@@ -288,7 +288,7 @@ Partial Public Class POSForm
     Private lblBFStorna As DevExpress.XtraEditors.LabelControl
     Private txtBFStorna As New DevExpress.XtraEditors.TextEdit
 
-    Private threadSlanjeStavki As System.Threading.Thread
+    Private zingThreadSlanjeStavki As System.Threading.Thread
 
     Private decPrenosVrijednostiUplate As Decimal
     Private ctlKojiPrenosiVrijednost As CalcEdit

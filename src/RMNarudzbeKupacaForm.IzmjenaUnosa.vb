@@ -238,7 +238,7 @@ Partial Public Class RMNarudzbeKupacaForm
         ' funkcija treba da cita postojece vrijednosti iz baze i stavi ih u objekat clSta
 
         ' Create new object clSta
-        Dim zaglavlje As classRMSta
+        Dim stavka As classRMSta
 
         staid = GVSta.GetRowCellValue(GVSta.FocusedRowHandle, colRMS_ID)
         clSta = New classRMSta(staid)
@@ -252,27 +252,27 @@ Partial Public Class RMNarudzbeKupacaForm
             GVSta.SelectRow(row)
         End If
 
-        zaglavlje = clSta
+        stavka = clSta
 
-        txtSifra.EditValue = zaglavlje.P03_RMS_SIFRA
+        txtSifra.EditValue = stavka.P03_RMS_SIFRA
 
-        myArtikalStruktura = classCjenovnik.GetArtikalNameEx(zaglavlje.P03_RMS_SIFRA, _Konto, False)
+        myArtikalStruktura = classCjenovnik.GetArtikalNameEx(stavka.P03_RMS_SIFRA, _Konto, False)
         lbnKataloski.Text = myArtikalStruktura.KatBr
         lbnNaziv.Text = myArtikalStruktura.Naziv & " (" & myArtikalStruktura.JM & ")"
         lbnGrupa.Text = myArtikalStruktura.GrupaNaziv
         lbnPakovanje.Text = myArtikalStruktura.Pakovanje
 
-        txtTarifa.Text = zaglavlje.P17_RMS_TARIFA
-        txtPorezPos.EditValue = FMDec(zaglavlje.P18_RMS_POREZPOS, 2)
-        ceKolicina.EditValue = FMDec(zaglavlje.P04_RMS_ULAZ, gK)
-        ceVPC.EditValue = FMDec(zaglavlje.P11_RMS_VPC, gZ)
-        txtPorez.Text = FMDec(zaglavlje.P19_RMS_POREZ, 2)
+        txtTarifa.Text = stavka.P17_RMS_TARIFA
+        txtPorezPos.EditValue = FMDec(stavka.P18_RMS_POREZPOS, 2)
+        ceKolicina.EditValue = FMDec(stavka.P04_RMS_ULAZ, gK)
+        ceVPC.EditValue = FMDec(stavka.P11_RMS_VPC, gZ)
+        txtPorez.Text = FMDec(stavka.P19_RMS_POREZ, 2)
         ' Tag keeps the tax rate at 10 decimals for later calculation, while the text shows only
         ' 2.
-        txtPorez.Tag = FMDec(zaglavlje.P19_RMS_POREZ, 10)
+        txtPorez.Tag = FMDec(stavka.P19_RMS_POREZ, 10)
         ' This property stores the line's tax amount, formatted to 2 decimals.
-        txtPorez.Properties.AccessibleDescription = FormatNumber(zaglavlje.P23_RMS_ULAZPOREZV, 2)
-        ceMPC.EditValue = FMDec(zaglavlje.P12_RMS_MPC, 2)
+        txtPorez.Properties.AccessibleDescription = FormatNumber(stavka.P23_RMS_ULAZPOREZV, 2)
+        ceMPC.EditValue = FMDec(stavka.P12_RMS_MPC, 2)
         ' Discounted unit prices start at zero and are only filled below when quantity is
         ' non-zero.
         ceVPCPopust.EditValue = FMDec(0, gZ)
@@ -280,37 +280,37 @@ Partial Public Class RMNarudzbeKupacaForm
         ' Retail orders show the discount percent to 2 decimals; other kinds use one more decimal
         ' than gZ.
         If _vrstaDokumenta = VrsteDokumenata.NarudzbeOdKupacaMal Then
-            cePopustPos.EditValue = FMDec(zaglavlje.P13_RMS_POPUSTPOS, 2)
+            cePopustPos.EditValue = FMDec(stavka.P13_RMS_POPUSTPOS, 2)
         Else
-            cePopustPos.EditValue = FMDec(zaglavlje.P13_RMS_POPUSTPOS, gZ + 1)
+            cePopustPos.EditValue = FMDec(stavka.P13_RMS_POPUSTPOS, gZ + 1)
         End If
 
-        cePopust.EditValue = FMDec(zaglavlje.P14_RMS_POPUSTV, gZ)
-        txtPopustOpis.EditValue = classPolitike.BazaToDisplay_Naziv(zaglavlje.P16_RMS_POPUSTOPIS)
+        cePopust.EditValue = FMDec(stavka.P14_RMS_POPUSTV, gZ)
+        txtPopustOpis.EditValue = classPolitike.BazaToDisplay_Naziv(stavka.P16_RMS_POPUSTOPIS)
         ' Tag keeps the raw database value; the editor shows only its display form.
-        txtPopustOpis.Tag = zaglavlje.P16_RMS_POPUSTOPIS
-        txtPopustracunica.EditValue = classPolitike.BazaToDisplay_Broj(zaglavlje.P15_RMS_POPUSTRACUNICA)
-        txtPopustracunica.Tag = zaglavlje.P15_RMS_POPUSTRACUNICA
+        txtPopustOpis.Tag = stavka.P16_RMS_POPUSTOPIS
+        txtPopustracunica.EditValue = classPolitike.BazaToDisplay_Broj(stavka.P15_RMS_POPUSTRACUNICA)
+        txtPopustracunica.Tag = stavka.P15_RMS_POPUSTRACUNICA
 
-        ceIznosSa.EditValue = FMDec(zaglavlje.P24_RMS_ULAZMPV, 2)
-        ceIznosBez.EditValue = FMDec(zaglavlje.P22_RMS_ULAZVPV, 2)
+        ceIznosSa.EditValue = FMDec(stavka.P24_RMS_ULAZMPV, 2)
+        ceIznosBez.EditValue = FMDec(stavka.P22_RMS_ULAZVPV, 2)
 
         ' Guards the divisions below against zero quantity. For example, ULAZVPV 150 over ULAZ 3
         ' gives a unit price of 50.
         If ceKolicina.EditValue <> 0 Then ' u nekim formama ide na ove dvije informacije
-            ceVPCPopust.EditValue = FMDec(zaglavlje.P22_RMS_ULAZVPV / zaglavlje.P04_RMS_ULAZ, gZ)
-            ceMPCPopust.EditValue = FMDec(zaglavlje.P24_RMS_ULAZMPV / zaglavlje.P04_RMS_ULAZ, 2)
+            ceVPCPopust.EditValue = FMDec(stavka.P22_RMS_ULAZVPV / stavka.P04_RMS_ULAZ, gZ)
+            ceMPCPopust.EditValue = FMDec(stavka.P24_RMS_ULAZMPV / stavka.P04_RMS_ULAZ, 2)
         End If
 
-        txtDodatniOpis.EditValue = zaglavlje.P33_RMS_DODATNIOPIS
+        txtDodatniOpis.EditValue = stavka.P33_RMS_DODATNIOPIS
 
-        _NC = zaglavlje.P09_RMS_NC
-        _Marza = zaglavlje.P10_RMS_MARZA
+        _NC = stavka.P09_RMS_NC
+        _Marza = stavka.P10_RMS_MARZA
 
-        If zaglavlje.P09_RMS_NC <> 0 Then
+        If stavka.P09_RMS_NC <> 0 Then
             ' Markup percent is (VPC - NC) / NC * 100, so VPC 120 on NC 100 gives 20. A zero NC
             ' cannot be divided by and is shown as 100.
-            _MarzaPos = FMDec((zaglavlje.P11_RMS_VPC - zaglavlje.P09_RMS_NC) / zaglavlje.P09_RMS_NC * 100, gZ + 1)
+            _MarzaPos = FMDec((stavka.P11_RMS_VPC - stavka.P09_RMS_NC) / stavka.P09_RMS_NC * 100, gZ + 1)
         Else
             _MarzaPos = FMDec(100, gZ + 1)
         End If
