@@ -1,9 +1,0 @@
-Namespace CloudGK
-    
-    Partial Public Class CloudGKClient
-        Inherits System.ServiceModel.ClientBase(Of LineWin.CloudGK.ICloudGK)
-        Implements LineWin.CloudGK.ICloudGK
-        
-    End Class
-    
-End Namespace
