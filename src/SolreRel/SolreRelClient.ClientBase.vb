@@ -1,7 +1,0 @@
-Namespace SolreRel
-    Partial Public Class SolreRelClient
-        Inherits System.ServiceModel.ClientBase(Of LineWin.SolreRel.ISolreRel)
-        Implements LineWin.SolreRel.ISolreRel
-
-    End Class
-End Namespace
