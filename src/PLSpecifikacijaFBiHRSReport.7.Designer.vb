@@ -1,4 +1,0 @@
-Partial Class PLSpecifikacijaFBiHRSReport
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class PLSpecifikacijaVlasnikReport
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
