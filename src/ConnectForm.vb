@@ -1,5 +1,5 @@
 ''' <summary>
-''' Prozor napretka dok se sifrarnici ucitavaju (promjena firme, MainForm.3): lbl1 je opis posla,
+''' Prozor napretka dok se sifrarnici ucitavaju (promjena firme, MainForm.OsnovniMeni): lbl1 je opis posla,
 ''' lblSifrarnici sifrarnik koji se upravo ucitava; svaki novi sifrarnik pomjera traku za korak.
 ''' </summary>
 Public Class ConnectForm

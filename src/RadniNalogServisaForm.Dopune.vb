@@ -6,7 +6,7 @@ Partial Public Class RadniNalogServisaForm
     Friend NotInheritable Class RMSource
         Friend Enum TipRM As Byte
             ''' <summary>
-            ''' The service work order: the form's other header save (RadniNalogServisaForm.5.vb)
+            ''' The service work order: the form's other header save (RadniNalogServisaForm.Ispis.vb)
             ''' gives classRMSnimiZagAsync iTip 0.
             ''' </summary>
             RadniNalogServisa = 0

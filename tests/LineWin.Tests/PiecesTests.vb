@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 
 ' Split classes joined into one: ArtikliForm and MojaFirmaForm get their only InitializeComponent from
-' their pieces under src/BelneRio. The forms are looked up by name so that this file compiles while they
+' their pieces ArtikliForm.InitializeComponent.Designer.vb and MojaFirmaForm.InitializeComponent.Designer.vb. The forms are looked up by name so that this file compiles while they
 ' are still kept out of the build.
 Public Class PiecesTests
 
@@ -12,7 +12,7 @@ Public Class PiecesTests
     End Function
 
     <Fact>
-    Public Sub ArtikliFormAndMojaFirmaFormGetTheLayoutOfTheirBelneRioPieces()
+    Public Sub ArtikliFormAndMojaFirmaFormGetTheLayoutOfTheirInitializeComponentPieces()
         Using f = NewForm("ArtikliForm")
             For Each name In {"GControl", "PNL", "gcImport", "btnNovi", "LayoutControl1"}
                 Assert.Single(f.Controls.Find(name, True))
