@@ -95,7 +95,7 @@ Public Class ALAVRManagerForm
     Private Sub Razduzi()
 
         ShowYesNo("Da li ste sigurni da želite razdužiti selektirani AVR/PVR?", "", "lorneTra EDI", False)
-        If gYesNo = 0 Then Return
+        If gYesNo = ENUM_YES_NO.NO Then Return
 
         Dim IDAVR As Integer = 0
 

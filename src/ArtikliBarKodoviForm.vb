@@ -41,7 +41,7 @@ Public Class ArtikliBarKodoviForm
         Dim dr As DataRow = gvBarKodovi.GetFocusedDataRow()
         If dr Is Nothing Then Exit Sub
         ShowYesNo(LR(2362, -1) & " " & NullToPrazno(dr("ART_BARKOD")), "", LR(21, -1), False)
-        If gYesNo <> 1 Then Exit Sub
+        If gYesNo <> ENUM_YES_NO.YES Then Exit Sub
         If dr.RowState <> DataRowState.Added Then
             Dim bk As New classArtikalBarkodovi(SifraArtikla)
             bk.BarKod = NullToPrazno(dr("ART_BARKOD", DataRowVersion.Original))

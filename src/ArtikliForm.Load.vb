@@ -184,7 +184,7 @@ Partial Public Class ArtikliForm
             Me.btnPrintaj.Enabled = True
         End If
         ' Offline mode blocks every change. Print stays as set above.
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             Me.btnIzmjeni.Enabled = False
             Me.btnBrisi.Enabled = False
             Me.btnNovi.Enabled = False

@@ -415,7 +415,7 @@ Partial Public Class ArtikliForm
         ' An empty code skips the question and leaves bObrisano False, so no row is touched.
         If lSifra = "" Then GoTo kraj
         ShowYesNo(LR(2362, -1) & " " & lSifra & " - " & GView.GetRowCellValue(GView.FocusedRowHandle, colART_NAZIV), "", LR(21, -1), False)
-        If gYesNo = 0 Then GoTo kraj
+        If gYesNo = ENUM_YES_NO.NO Then GoTo kraj
         ' The focused row is remembered before the delete so focus can move next to it afterwards.
         myRowIndex = GView.FocusedRowHandle
         bObrisano = classArtikal.Brisi(lSifra)

@@ -215,7 +215,7 @@ Partial Public Class ArtikliForm
                     ' The confirmation is asked only when the cache already holds articles. gYesNo
                     ' = 0 means the user declined.
                     ShowYesNo(LR(955), , "lorneTra EDI")
-                    If gYesNo = 0 Then Exit Sub
+                    If gYesNo = ENUM_YES_NO.NO Then Exit Sub
                 End If
 
                 Dim filename As String

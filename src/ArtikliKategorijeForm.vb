@@ -86,7 +86,7 @@ Public Class ArtikliKategorijeForm
             btnBrisi.Enabled = False
         End If
 
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             btnIzmjeni.Enabled = False
             btnBrisi.Enabled = False
             btnNovi.Enabled = False
@@ -340,7 +340,7 @@ Public Class ArtikliKategorijeForm
             If GViewGrupe.FocusedRowHandle >= 0 Then
                 ' In online mode (gOnlineOffLine = 1), a row whose AGP_ID is negative cannot be
                 ' opened for editing. The ID is compared through its display text.
-                If Not (GViewGrupe.GetRowCellDisplayText(GViewGrupe.FocusedRowHandle, Me.colAGP_ID) < 0 And gOnlineOffLine = 1) Then
+                If Not (GViewGrupe.GetRowCellDisplayText(GViewGrupe.FocusedRowHandle, Me.colAGP_ID) < 0 And gOnlineOffLine = OnlineOffLine.OnLine) Then
 
                     ClearFields()
                     isNew = False
@@ -377,7 +377,7 @@ Public Class ArtikliKategorijeForm
         If btnBrisi.Enabled = True Then
             ' Same rule as editing: in online mode, a row with a negative AGP_ID cannot be
             ' deleted.
-            If Not (GViewGrupe.GetRowCellDisplayText(GViewGrupe.FocusedRowHandle, Me.colAGP_ID) < 0 And gOnlineOffLine = 1) Then
+            If Not (GViewGrupe.GetRowCellDisplayText(GViewGrupe.FocusedRowHandle, Me.colAGP_ID) < 0 And gOnlineOffLine = OnlineOffLine.OnLine) Then
                 Dim myRezultat As String = ""
                 ' myRowIndex stays 0 unless the delete is confirmed.
                 myRowIndex = 0
@@ -387,7 +387,7 @@ Public Class ArtikliKategorijeForm
                     ShowYesNo(LR(2362, -1) & " " & myGrupaID & " - " & GViewGrupe.GetFocusedRowCellValue(Me.colAGP_NAZIV), "", LR(21, -1), False)
 
 
-                    If gYesNo = 0 Then Exit Sub
+                    If gYesNo = ENUM_YES_NO.NO Then Exit Sub
                     myRowIndex = GViewGrupe.FocusedRowHandle
 
                     myRezultat = classArtikliKategorije.BrisiGrupu(myGrupaID)

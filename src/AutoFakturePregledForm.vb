@@ -230,7 +230,7 @@ Public Class AutoFakturePregledForm
 
     Private Sub PopraviTekuciJob()
         ShowYesNo("Ova opcija će pokušati popraviti selektirani Scheduler", "Da li ste sigurni da želite nastaviti?", "POPRAVKA")
-        If gYesNo <> 0 Then
+        If gYesNo <> ENUM_YES_NO.NO Then
             If Not GView.RowCount = 0 Then
                 If Not GView.FocusedRowHandle = Int32.MinValue Then
                     Dim sch_faz_id As Integer = 0

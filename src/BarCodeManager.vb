@@ -71,7 +71,7 @@ Public Class BarCodeManager
         If dr Is Nothing Then Exit Sub
         Dim sifra As String = NullToPrazno(dr("ART_SIFRA"))
         ShowYesNo(LR(2362, -1) & " " & sifra, "", LR(21, -1), True)
-        If gYesNo <> 1 Then Exit Sub
+        If gYesNo <> ENUM_YES_NO.YES Then Exit Sub
         classArtikalBarkodovi.BrisiSveBarkodoveArtikla(sifra)
         For Each r As DataRow In CType(gcBarKodovi.DataSource, DataTable).Select("ART_SIFRA='" & sifra.Replace("'", "''") & "'")
             r.Delete()

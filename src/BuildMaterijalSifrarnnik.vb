@@ -65,7 +65,7 @@ Public Class BuildMaterijalSifrarnnik
             Me.btnPrintaj.Enabled = True
         End If
 
-        Dim isBlock As Boolean = GetUser.UserRights(gFirmaGUID).mnuBuild = 1 Or gOnlineOffLine = 0
+        Dim isBlock As Boolean = GetUser.UserRights(gFirmaGUID).mnuBuild = 1 Or gOnlineOffLine = OnlineOffLine.OffLine
     End Sub
 
     Private Sub btnNovi_Click(sender As Object, e As EventArgs) Handles btnNovi.Click
@@ -333,7 +333,7 @@ Public Class BuildMaterijalSifrarnnik
 
             ShowYesNo(LR(2362, -1) & " " & tmpMaterijalID, "", LR(21, -1), False)
             ' ShowYesNo reports the answer through gYesNo, and 0 means the user declined.
-            If gYesNo = 0 Then
+            If gYesNo = ENUM_YES_NO.NO Then
                 Exit Sub
             End If
 

@@ -117,7 +117,7 @@ Partial Public Class BuildNormeForm
         Dim uNorme As Boolean
         ' Norm rights are granted when mnuBuild is 1 for the current company, or when
         ' gOnlineOffLine is 0.
-        uNorme = (GetUser.UserRights(gFirmaGUID).mnuBuild = 1) Or (gOnlineOffLine = 0)
+        uNorme = (GetUser.UserRights(gFirmaGUID).mnuBuild = 1) Or (gOnlineOffLine = OnlineOffLine.OffLine)
 
     End Sub
 

@@ -73,7 +73,7 @@ Partial Public Class BuildNormeForm
         MyRowIndex = GVMas.FocusedRowHandle
         ShowYesNo(LR(2362, -1) & " " & MasId, "", LR(21, -1), False)
         ' A gYesNo of zero means the user declined the delete.
-        If gYesNo = 0 Then Exit Sub
+        If gYesNo = ENUM_YES_NO.NO Then Exit Sub
         Dim poruka As String = String.Empty
         Dim BLClient As New CloudBuild.CloudBuildClient
         BLClient.ClientCredentials.UserName.UserName = modConstants.gAutoLoginKorisnik

@@ -417,7 +417,7 @@ Partial Public Class BuildNormeForm
         MyRowIndex = Me.GVNorme.FocusedRowHandle
         ShowYesNo(LR(2362, -1) & " " & KupacID, "", LR(21, -1), False)
         ' A gYesNo of 0 means the user declined, and nothing is sent.
-        If gYesNo = 0 Then Exit Sub
+        If gYesNo = ENUM_YES_NO.NO Then Exit Sub
 
         Dim sMsg As String = String.Empty
         Dim Client As New CloudBuild.CloudBuildClient()

@@ -76,7 +76,7 @@ Partial Public Class BuildNormeForm
 
             ' Deletion proceeds only if the confirmation leaves gYesNo non-zero.
             ShowYesNo(LR(2362, -1) & " " & CStr(mRBR), "", LR(21, -1), False)
-            If gYesNo = 0 Then Exit Sub
+            If gYesNo = ENUM_YES_NO.NO Then Exit Sub
 
             Dim BS As String = String.Empty
             Dim proxy As New LineWin.CloudBuild.CloudBuildClient
@@ -398,7 +398,7 @@ Partial Public Class BuildNormeForm
             MyRowIndex = GVMaterijal.FocusedRowHandle
 
             ShowYesNo(LR(2362, -1) & " " & MatID, "", LR(21, -1), False)
-            If gYesNo = 0 Then Exit Sub
+            If gYesNo = ENUM_YES_NO.NO Then Exit Sub
 
             Dim BS As String = String.Empty
             Dim proxy As New LineWin.CloudBuild.CloudBuildClient

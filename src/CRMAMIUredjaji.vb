@@ -125,7 +125,7 @@ Public Class CRMAMIUredjaji
         If AMIUredjajID <> "" Then
             ShowYesNo(modPomocneFunkcije.LR(2362, -1) & " " & AMIUredjajID, "", LR(21, -1), False)
             ' A zero in gYesNo after the prompt cancels the deletion.
-            If gYesNo = 0 Then
+            If gYesNo = ENUM_YES_NO.NO Then
                 Exit Sub
             End If
             deleteRow = gvUredjaji.FocusedRowHandle

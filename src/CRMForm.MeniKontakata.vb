@@ -31,7 +31,7 @@ Partial Public Class CRMForm
             ID = GVTasks.GetFocusedRowCellValue(cotCRM_ID)
             ShowYesNo(LR(2362, -1) & " " & GVTasks.GetFocusedRowCellValue(cotCRM_NAPOMENA), "", LR(21, -1), False)
 
-            If gYesNo = 0 Then Exit Sub
+            If gYesNo = ENUM_YES_NO.NO Then Exit Sub
 
             ' The attached document is removed first because _BrisiDoc reads the file reference
             ' from the focused row, which is gone after DeleteRow.

@@ -105,7 +105,7 @@ Public Class CRMVitrineForm
         End If
 
         ' Offline (0) blocks every change, whatever the user's rights.
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             btnIzmjeni.Enabled = False
             btnBrisi.Enabled = False
             btnNovi.Enabled = False
@@ -494,7 +494,7 @@ Public Class CRMVitrineForm
         If btnIzmjeni.Enabled Then
             If Not GView.FocusedRowHandle < 0 Then
                 ' While gOnlineOffLine is 1, rows with a negative ID cannot be edited.
-                If Not (CInt(GView.GetRowCellDisplayText(GView.FocusedRowHandle, colVIT_ID)) < 0 And gOnlineOffLine = 1) Then
+                If Not (CInt(GView.GetRowCellDisplayText(GView.FocusedRowHandle, colVIT_ID)) < 0 And gOnlineOffLine = OnlineOffLine.OnLine) Then
 
                     ClearFields()
 
@@ -527,7 +527,7 @@ Public Class CRMVitrineForm
             ' These are the grid's invalid-row and auto-filter-row handles; grouping is off, so
             ' other rows are data rows.
             If Not (GView.FocusedRowHandle = Integer.MinValue Or GView.FocusedRowHandle = -2147483646) Then
-                If Not (CInt(GView.GetRowCellDisplayText(GView.FocusedRowHandle, colVIT_ID)) < 0 And gOnlineOffLine = 1) Then
+                If Not (CInt(GView.GetRowCellDisplayText(GView.FocusedRowHandle, colVIT_ID)) < 0 And gOnlineOffLine = OnlineOffLine.OnLine) Then
                     Dim myRezultat As String = ""
 
                     myRowIndex = 0

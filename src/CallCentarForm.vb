@@ -164,7 +164,7 @@ Public Class CallCentarForm
     Private Sub btnBrisi_Click(sender As Object, e As EventArgs) Handles btnBrisi.Click
         If myID = 0 Then Exit Sub
         ShowYesNo(LR(2362, -1) & " " & txtPartner.Text, "", LR(21, -1), False)
-        If gYesNo <> 1 Then Exit Sub
+        If gYesNo <> ENUM_YES_NO.YES Then Exit Sub
         Dim ws = Klijent()
         Try
             Dim rez As String = ws.CallCentar_Brisi(gFirmaGUID, myID)

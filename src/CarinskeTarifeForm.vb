@@ -120,7 +120,7 @@ Public Class CarinskeTarifeForm
 			btnPrintaj.Enabled = True
 		End If
 
-		If gOnlineOffLine = 0 Then
+		If gOnlineOffLine = OnlineOffLine.OffLine Then
 			btnIzmjeni.Enabled = False
 			btnBrisi.Enabled = False
 			btnNovi.Enabled = False
@@ -387,7 +387,7 @@ Public Class CarinskeTarifeForm
 		If Not String.IsNullOrEmpty(id_a) Then
 			ShowYesNo(LR(2362) & " " & id_a & " - " & GView.GetRowCellValue(GView.FocusedRowHandle, colCT_NAZIV), "", LR(21), False)
 
-			If gYesNo = 0 Then Return
+			If gYesNo = ENUM_YES_NO.NO Then Return
 
 			myRowIndex = GView.FocusedRowHandle
 			odg = classCarinskeTarife.Brisi(id_a)

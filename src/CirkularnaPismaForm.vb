@@ -140,7 +140,7 @@ Public Class CirkularnaPismaForm
         Dim id As Integer = CInt(NullToNula(GView.GetFocusedRowCellValue(colID)))
         If id = 0 Then Exit Sub
         ShowYesNo(LR(2362, -1) & " " & NullToPrazno(GView.GetFocusedRowCellValue(colBROJ)), "", LR(21, -1), False)
-        If gYesNo <> 1 Then Exit Sub
+        If gYesNo <> ENUM_YES_NO.YES Then Exit Sub
         Dim ws = Klijent()
         Try
             ws.CirPisma_Brisi(gFirmaGUID, id)

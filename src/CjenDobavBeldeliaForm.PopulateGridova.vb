@@ -210,7 +210,7 @@ Partial Public Class CjenDobavBeldeliaForm
         Dim cControl As ColumnView = GControl.FocusedView
         cdSifra = NullToPrazno(Convert.ToString(cControl.GetRowCellValue(cControl.FocusedRowHandle, colCD_SIFRA)))
         ' Linking and unlinking are available only when gOnlineOffLine is 1.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             If cdSifra = "" Then
                 cm_SetovanjeArtikla.Enabled = False
                 cm_UparivanjeSifre.Enabled = True
@@ -337,7 +337,7 @@ Partial Public Class CjenDobavBeldeliaForm
         Dim cControl As ColumnView = GCCjenDobav2.FocusedView
         moja = NullToPrazno(cControl.GetRowCellValue(cControl.FocusedRowHandle, colCD_SIFRA2).ToString)
 
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             If moja = "" Then
                 cm4_RazduziParSifri.Enabled = False
                 cm4_RazduziParSifri.Text = LR(3109)

@@ -241,7 +241,7 @@ Partial Public Class CjenovnikForm
             Case 20
                 ShowYesNo("Ova opcija će AKTIVIRATI sve cijene u svim skladištima za koje postoji stanje.", "Da li ste sigurni da želite nastaviti?", "UPOZORENJE", False)
                 ' ShowYesNo leaves the answer in gYesNo, and 0 means No.
-                If gYesNo = 0 Then
+                If gYesNo = ENUM_YES_NO.NO Then
                     Exit Sub
                 End If
 
@@ -301,7 +301,7 @@ Partial Public Class CjenovnikForm
                 ' from the current filter.
                 Dim sklad As Short = GView.GetRowCellValue(GView.FocusedRowHandle, colSKC_SKLADISTE)
                 ShowYesNo("Uva opcija će DEAKTIVIRATI sve cijene u tekućem za koje ne postoji promet i cijena.", "Cijene se mogu naknadno ponovo aktivirati ako za to postoji potreba. Da li ste sigurni da želite nastaviti?", "UPOZORENJE", False)
-                If gYesNo = 0 Then
+                If gYesNo = ENUM_YES_NO.NO Then
                     Exit Sub
                 End If
 
@@ -335,7 +335,7 @@ Partial Public Class CjenovnikForm
             Case 27
                 Dim sklad As Short = GView.GetRowCellValue(GView.FocusedRowHandle, colSKC_SKLADISTE)
                 ShowYesNo("Uva opcija će DEAKTIVIRATI sve cijene u tekućem za koje ne postoji stanje.", "Cijene se mogu naknadno ponovo aktivirati ako za to postoji potreba. Da li ste sigurni da želite nastaviti?", "UPOZORENJE", False)
-                If gYesNo = 0 Then
+                If gYesNo = ENUM_YES_NO.NO Then
                     Exit Sub
                 End If
 
@@ -374,7 +374,7 @@ Partial Public Class CjenovnikForm
                 Dim saLagerom As Boolean = True
                 ShowYesNo("Da li želite export lagera?", "Ukoliko ne radite export lagera exportovat će se samo artikli.", "lorneTra EDI", False)
                 ' No exports articles only and sends as SIK2. Yes exports stock and sends as SIK1.
-                If gYesNo = 0 Then
+                If gYesNo = ENUM_YES_NO.NO Then
                     saLagerom = False
                     dtLornetraEDI = classCjenovnik.ExportArtikalIzCjenovnikaZaSIKComputers(GView.GetRowCellValue(GView.FocusedRowHandle, colSKC_SKLADISTE))
                 Else

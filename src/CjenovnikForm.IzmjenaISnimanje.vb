@@ -265,7 +265,7 @@ Partial Public Class CjenovnikForm
                 End If
                 ' gYesNo 0 means the user declined. Confirmation is asked only when the focused
                 ' row has a code.
-                If gYesNo = 0 Then Exit Sub
+                If gYesNo = ENUM_YES_NO.NO Then Exit Sub
             End If
             strSifra = String.Empty
             'Build a list of ID's.

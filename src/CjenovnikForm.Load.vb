@@ -331,7 +331,7 @@ Partial Public Class CjenovnikForm
 
     ' The offline and rights checks come after the row-count check and can only disable buttons,
     ' never re-enable them. Offline mode blocks Edit and Delete but leaves New and Services alone.
-    If gOnlineOffLine = 0 Then
+    If gOnlineOffLine = OnlineOffLine.OffLine Then
       btnIzmjeni.Enabled = False
       btnBrisi.Enabled = False
     End If

@@ -75,7 +75,7 @@ Public Class CleaningList
 
     Friend Function PromijeniSve() As Boolean
         ShowYesNo(btnPromijeniSve.Text & ": " & NullToPrazno(seStatus.EditValue) & "?", "", Me.Text, True)
-        If gYesNo = 0 Then Return False
+        If gYesNo = ENUM_YES_NO.NO Then Return False
         Dim vrati As String
         Try
             Dim xws = Klijent()

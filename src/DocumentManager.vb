@@ -141,7 +141,7 @@ Public Class DocumentManager
         Dim red As DataRow = GView.GetFocusedDataRow
         If red Is Nothing OrElse Pointer(red) = "" Then Exit Sub
         ShowYesNo(LR(2362, -1) & " " & NullToPrazno(red("Naziv")), "", LR(21, -1), False)
-        If gYesNo <> 1 Then Exit Sub
+        If gYesNo <> ENUM_YES_NO.YES Then Exit Sub
         Dim p As String = Pointer(red)
         classDocumentManager.DeleteDocument(p.Substring(0, p.IndexOf("/")), NullToPrazno(red("Naziv")))
         PopulateGrid()

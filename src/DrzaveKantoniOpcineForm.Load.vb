@@ -114,7 +114,7 @@ Partial Public Class DrzaveKantoniOpcineForm
         End If
 
         'KAKO NEMA ONLINE OPCIJA, SVE JE ZATVORENO
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             btnIzmjeniGrad.Enabled = False
             btnNoviGrad.Enabled = False
             btnIzmjeniKanton.Enabled = False

@@ -11,7 +11,7 @@ Partial Public Class DrzaveKantoniOpcineForm
         ' Editing needs the button enabled and a focused data row (handle 0 or above). Rows with a
         ' negative ID cannot be edited while gOnlineOffLine is 1. Both sides of the inner And are
         ' evaluated, so the ID text is always converted.
-        If btnIzmjeniDrzavu.Enabled AndAlso Not GViewDrzave.FocusedRowHandle < 0 AndAlso Not (CInt(GViewDrzave.GetRowCellDisplayText(GViewDrzave.FocusedRowHandle, colDRZAVA_ID)) < 0 And gOnlineOffLine = 1) Then
+        If btnIzmjeniDrzavu.Enabled AndAlso Not GViewDrzave.FocusedRowHandle < 0 AndAlso Not (CInt(GViewDrzave.GetRowCellDisplayText(GViewDrzave.FocusedRowHandle, colDRZAVA_ID)) < 0 And gOnlineOffLine = OnlineOffLine.OnLine) Then
             ClearFields()
             myDrzava = GViewDrzave.GetRowCellValue(GViewDrzave.FocusedRowHandle, colDRZAVA_ID)
             isNew = False
@@ -48,7 +48,7 @@ Partial Public Class DrzaveKantoniOpcineForm
 #Region "Kanton"
 
     Private Sub IzmjeniKanton()
-        If btnIzmjeniKanton.Enabled AndAlso Not GViewKantoni.FocusedRowHandle < 0 AndAlso Not (CInt(GViewKantoni.GetRowCellDisplayText(GViewKantoni.FocusedRowHandle, colKANTON_ID)) < 0 And gOnlineOffLine = 1) Then
+        If btnIzmjeniKanton.Enabled AndAlso Not GViewKantoni.FocusedRowHandle < 0 AndAlso Not (CInt(GViewKantoni.GetRowCellDisplayText(GViewKantoni.FocusedRowHandle, colKANTON_ID)) < 0 And gOnlineOffLine = OnlineOffLine.OnLine) Then
             ClearFields()
             myKanton = GViewKantoni.GetRowCellValue(GViewKantoni.FocusedRowHandle, colKANTON_ID)
             isNew = False
@@ -86,7 +86,7 @@ Partial Public Class DrzaveKantoniOpcineForm
 #Region "Grad"
 
     Private Sub IzmjeniGrad()
-        If btnIzmjeniGrad.Enabled AndAlso Not GViewOpcine.FocusedRowHandle < 0 AndAlso Not (CInt(GViewOpcine.GetRowCellDisplayText(GViewOpcine.FocusedRowHandle, colGRAD_ID)) < 0 And gOnlineOffLine = 1) Then
+        If btnIzmjeniGrad.Enabled AndAlso Not GViewOpcine.FocusedRowHandle < 0 AndAlso Not (CInt(GViewOpcine.GetRowCellDisplayText(GViewOpcine.FocusedRowHandle, colGRAD_ID)) < 0 And gOnlineOffLine = OnlineOffLine.OnLine) Then
             ClearFields()
             myOpcina = GViewOpcine.GetRowCellValue(GViewOpcine.FocusedRowHandle, colGRAD_ID)
             isNew = False
@@ -120,7 +120,7 @@ Partial Public Class DrzaveKantoniOpcineForm
             Exit Sub
         End If
 
-        If Not (CInt(GViewDrzave.GetRowCellDisplayText(GViewDrzave.FocusedRowHandle, colDRZAVA_ID)) < 0 And gOnlineOffLine = 1) Then
+        If Not (CInt(GViewDrzave.GetRowCellDisplayText(GViewDrzave.FocusedRowHandle, colDRZAVA_ID)) < 0 And gOnlineOffLine = OnlineOffLine.OnLine) Then
             Dim odgovor As String = ""
             myDrzava = GViewDrzave.GetRowCellValue(GViewDrzave.FocusedRowHandle, colDRZAVA_ID)
 
@@ -152,7 +152,7 @@ Partial Public Class DrzaveKantoniOpcineForm
     End Sub
 
     Private Sub BrisiKanton()
-        If Not (CInt(GViewKantoni.GetRowCellDisplayText(GViewKantoni.FocusedRowHandle, colKANTON_ID)) < 0 And gOnlineOffLine = 1) Then
+        If Not (CInt(GViewKantoni.GetRowCellDisplayText(GViewKantoni.FocusedRowHandle, colKANTON_ID)) < 0 And gOnlineOffLine = OnlineOffLine.OnLine) Then
             ' This holds the canton's DRZAVA_ID, not a row index.
             Dim _row As Integer = GViewKantoni.GetRowCellValue(GViewKantoni.FocusedRowHandle, colK_DRZAVAID)
             'Zabrana BrisanjA Kantona u BiH
@@ -186,7 +186,7 @@ Partial Public Class DrzaveKantoniOpcineForm
     End Sub
 
     Private Sub BrisiGrad()
-        If Not (CInt(GViewOpcine.GetRowCellDisplayText(GViewOpcine.FocusedRowHandle, colGRAD_ID)) < 0 And gOnlineOffLine = 1) Then
+        If Not (CInt(GViewOpcine.GetRowCellDisplayText(GViewOpcine.FocusedRowHandle, colGRAD_ID)) < 0 And gOnlineOffLine = OnlineOffLine.OnLine) Then
             Dim odgovor As String = ""
             myRowIndex = 0
             myOpcina = GViewOpcine.GetRowCellValue(GViewOpcine.FocusedRowHandle, colGRAD_ID)

@@ -342,7 +342,7 @@ Public Class EvidencijaSerBrForm
 
     Private Sub PopulateSerijskeBrojeveZaDokumentAsync()
         ' Loads only when gOnlineOffLine is 1. Otherwise both serial tables stay Nothing.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim myRMSta As New classRMSta(Me, "SerijskiBrojevi", Me.Name)
             myRMSta.P02_RMZ_ID = myZagID
             ' The kind of record goes as myTIP + 1, so 0 to 3 become 1 to 4. Direction is 0 for

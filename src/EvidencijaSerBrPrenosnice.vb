@@ -285,7 +285,7 @@ Public Class EvidencijaSerBrPrenosnice
     ''' RepopulateSerBr does nothing and saving writes no serial rows.
     ''' </summary>
     Private Sub PopulateSerijskeBrojeveZaDokumentAsync()
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim cg As New classRMSta(Me, "SerijskiBrojevi", MyBase.Name)
             cg.P02_RMZ_ID = myZagID
             ' myTIP 0..3 is sent as 1..4.

@@ -115,7 +115,7 @@ Public Class FEFO3NoviArtikal
             If statusStavke <> 0 Then
                 If statusStavke = 1 Then
                     ShowYesNo(LR(3332, -1), LR(2154, -1), LR(20, -1), False)
-                    If gYesNo = 0 Then
+                    If gYesNo = ENUM_YES_NO.NO Then
                         Exit Sub
                     End If
                 Else

@@ -142,7 +142,7 @@ Public Class FUCjenovnikForm
             btnPrintaj.Enabled = True
         End If
 
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             btnIzmjeni.Enabled = False
             btnBrisi.Enabled = False
             btnNovi.Enabled = False
@@ -639,7 +639,7 @@ Public Class FUCjenovnikForm
 
         If OznakaArtikla <> "" Then
             ShowYesNo(LR(2362, -1) & " " & OznakaArtikla & " - " & GView.GetRowCellValue(GView.FocusedRowHandle, colART_NAZIV), "", LR(21, -1), False)
-            If gYesNo = 0 Then Exit Sub
+            If gYesNo = ENUM_YES_NO.NO Then Exit Sub
 
             myRowIndex = GView.FocusedRowHandle
             bObrisan = classArtikal.Brisi(OznakaArtikla)
@@ -744,7 +744,7 @@ Public Class FUCjenovnikForm
     ''' </summary>
     Private Sub ImportXML()
         ShowYesNo(LR(955, -1), "", "lorneTra EDI", False)
-        If gYesNo = 0 Then Exit Sub
+        If gYesNo = ENUM_YES_NO.NO Then Exit Sub
 
         Dim FromPath As String = String.Empty
         Dim errMessage As String = String.Empty

@@ -412,7 +412,7 @@ Partial Public Class FUFaktureForm
 
     ''' <summary>The serial numbers of the focused invoice (EvidencijaSerBrForm, the whole document), as FaktureForm's service 2 opens them (online only).</summary>
     Private Sub cm_SerBr_Click(sender As Object, e As EventArgs) Handles cm_SerBr.Click
-        If gOnlineOffLine <> 1 OrElse GVZag.FocusedRowHandle < 0 Then Exit Sub
+        If gOnlineOffLine <> OnlineOffLine.OnLine OrElse GVZag.FocusedRowHandle < 0 Then Exit Sub
         Dim EvSerBr As New EvidencijaSerBrForm With {.MdiParent = Me.MdiParent, .myTIP = 0, .myStaID = -1, .myZagID = GVZag.GetFocusedRowCellValue(colID),
                                                      .myKonto = mySklad, .myDok = GVZag.GetFocusedRowCellValue(colDOK), .myDatDok = GVZag.GetFocusedRowCellValue(colDATDOK), .myVD = myVrstaDokumenta}
         EvSerBr.Show()
@@ -452,7 +452,7 @@ Partial Public Class FUFaktureForm
 
     ''' <summary>The automatic invoices' overview, as FaktureForm's same menu item opens it (online only).</summary>
     Private Sub cm_autoFakture_Click(sender As Object, e As EventArgs) Handles cm_autoFakture.Click
-        If gOnlineOffLine <> 1 Then
+        If gOnlineOffLine <> OnlineOffLine.OnLine Then
             OpcijaNijeDostupnaUOffLine()
             Exit Sub
         End If

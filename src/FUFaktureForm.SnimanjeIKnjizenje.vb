@@ -119,7 +119,7 @@ Partial Public Class FUFaktureForm
         ' 1 is online, so the save runs on a worker thread. Otherwise the row goes into the
         ' offline cache and XML_Sync is called. In both cases the function returns True without
         ' waiting for the save to finish.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
 
             Dim snimiStaObj As New classRMSnimiStaAsync(Me, isNew, String.Empty, clSta, Me.Name)
 
@@ -443,7 +443,7 @@ Partial Public Class FUFaktureForm
 
     Private Sub Knjizi()
         ' Posting is not available offline.
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             WarningMessage(LR(2746))
             Exit Sub
         End If

@@ -594,7 +594,7 @@ Partial Public Class FUFaktureForm
                             ShowYesNo(LR(1502), LR(1503), LR(21), False)
                             ' When gYesNo is 0, the duplicate is refused: the code is cleared and
                             ' e.Cancel keeps focus in the field.
-                            If gYesNo = 0 Then
+                            If gYesNo = ENUM_YES_NO.NO Then
                                 c.EditValue = String.Empty
                                 lbnSifra.Text = String.Empty
                                 e.Cancel = True

@@ -48,7 +48,7 @@ Partial Public Class FaktureForm
 
     Private Sub lblSifra_Click(sender As Object, e As EventArgs) Handles lblSifra.Click
 
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             If String.IsNullOrWhiteSpace(txtSifra.Text) Then ''ujedno ovdje puštam readonly pa mogu i read only polje iskoristiti
                 Exit Sub
             End If

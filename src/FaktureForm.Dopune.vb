@@ -799,7 +799,7 @@ Partial Public Class FaktureForm
 
     ''' <summary>Prints every invoice of the grid at once, through FaktureZbirnoPrintForm as POSForm does.</summary>
     Private Sub btnZbirnoPrintanje_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnZbirnoPrintanje.ItemClick
-        If gOnlineOffLine <> 1 Then
+        If gOnlineOffLine <> OnlineOffLine.OnLine Then
             OpcijaNijeDostupnaUOffLine()
             Exit Sub
         End If
@@ -848,7 +848,7 @@ Partial Public Class FaktureForm
 
     ''' <summary>The automatic invoices' overview, as the main window opens it (online only).</summary>
     Private Sub cm_autoFakture_Click(sender As Object, e As EventArgs) Handles cm_autoFakture.Click
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim oTemp As New AutoFakturePregledForm
             oTemp.MdiParent = Me.MdiParent
             oTemp.Show()
@@ -984,7 +984,7 @@ Partial Public Class FaktureForm
     ''' </summary>
     Private Sub PrikaziInfoArtikla(ByVal zaSifru As String)
         If String.IsNullOrEmpty(zaSifru) Then Return
-        If gOnlineOffLine <> 1 Then
+        If gOnlineOffLine <> OnlineOffLine.OnLine Then
             memoInfoArtikla.Text = "..:: OFFLINE ::.."
             Return
         End If

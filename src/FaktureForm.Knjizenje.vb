@@ -26,14 +26,14 @@ Partial Public Class FaktureForm
     Inherits DevExpress.XtraEditors.XtraForm
 
     Private Sub Knjizi()
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             WarningMessage(LR(2746))
             Exit Sub
         End If
         If Not GVZag.RowCount = 0 Then
             If Not (GVZag.FocusedRowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle Or GVZag.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle) Then
                 If btnKnjizi.Enabled Then
-                    If gOnlineOffLine = 1 Then
+                    If gOnlineOffLine = OnlineOffLine.OnLine Then
                         ' When MoguLiDodatiRekord returns 1, the user is warned and the whole
                         ' process ends. End stops it at once, so nothing after this line runs.
                         If MoguLiDodatiRekord() = 1 Then

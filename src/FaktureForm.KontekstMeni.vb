@@ -85,7 +85,7 @@ Partial Public Class FaktureForm
 
         If trenutnoPravo = 3 Or trenutnoPravo = 5 Then ' mora modifikacijsko pravo
             ShowYesNo("Ova opcija će ažurirati dodatni tekst na stavkama tekuće fakture uzimajući opis iz šifrarnika artikala.", LR(2154), LR(20).ToUpper, False)
-            If gYesNo <> 0 Then
+            If gYesNo <> ENUM_YES_NO.NO Then
                 classServisiRM.AzurirajDodatniTekst(GVZag.GetFocusedRowCellValue(colRMZ_ID))
                 PopulateGridStavke(GVZag.GetFocusedRowCellValue(colRMZ_ID))
             End If
@@ -274,7 +274,7 @@ Partial Public Class FaktureForm
         ' note.
         If GVZag.FocusedRowHandle < 0 Then Exit Sub
         ' No credit note is created when gOnlineOffLine is 0.
-        If gOnlineOffLine = 0 Then Exit Sub
+        If gOnlineOffLine = OnlineOffLine.OffLine Then Exit Sub
 
         Dim vRet As String = String.Empty
         ' The header editors must hold the focused invoice, because clZag below is filled from

@@ -273,7 +273,7 @@ Partial Public Class FaktureForm
             If NovaSifra Then
               ShowYesNo(LR(1502, -1), LR(1503, -1), LR(21, -1), False)
               ' When gYesNo is 0, the field is cleared and validation is cancelled.
-              If gYesNo = 0 Then
+              If gYesNo = ENUM_YES_NO.NO Then
                 txtArtikl.EditValue = String.Empty
                 lbnNaziv.Text = String.Empty
                 lbnKataloski.Text = String.Empty
@@ -802,7 +802,7 @@ Partial Public Class FaktureForm
 
             ' The contract items load only in online mode and only for a nonzero contract ID.
             ' NullToNula turns a null into 0.
-            If gOnlineOffLine = 1 Then
+            If gOnlineOffLine = OnlineOffLine.OnLine Then
                 Dim ugovorID As Decimal = NullToNula(GVZag.GetRowCellValue(e.FocusedRowHandle, Me.colRMZ_REAL_UGOVORID))
 
                 If ugovorID <> 0 Then

@@ -107,7 +107,7 @@ Partial Public Class FaktureForm
         ' In online mode, the line count returned by KontrolaPrinta must equal the rows in the
         ' bound DataTable. On a mismatch the grid is reloaded from the database and printing
         ' stops, so unsaved or stale lines are never printed.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim cntStavki As Decimal = CDec(colRMS_IZLAZMPV.SummaryItem.SummaryValue.ToString)
             Dim cntStavki2 As Integer = CType(GCSta.DataSource, DataTable).Rows.Count
             If classRMZag.KontrolaPrinta(CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID)), provjera) <> cntStavki2 Then
@@ -234,7 +234,7 @@ Partial Public Class FaktureForm
 
         ' Only offline mode prepares the print dataset. In online mode the reports and print form
         ' receive Nothing and must get their data themselves.
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             PripremiPrintDS(CType(GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colRMZ_ID).ToString, Integer))
         Else
             printDS = Nothing
@@ -248,7 +248,7 @@ Partial Public Class FaktureForm
                     ' printing again. Declining jumps past all printing.
                     If Not String.IsNullOrEmpty(NullToPrazno(GVZag.GetFocusedRowCellValue(colRMZ_BF))) Then
                         ShowYesNo(LR(1788), LR(1789), LR(20), False)
-                        If gYesNo = 0 Then
+                        If gYesNo = ENUM_YES_NO.NO Then
                             GoTo IzDirektPrinta
                         End If
                     End If
@@ -374,7 +374,7 @@ Partial Public Class FaktureForm
                     DirektPrintSaFiskalnim = 2
                     If Not String.IsNullOrEmpty(NullToPrazno(GVZag.GetFocusedRowCellValue(colRMZ_BF))) Then
                         ShowYesNo(LR(1788), LR(1789), LR(20), False)
-                        If gYesNo = 0 Then
+                        If gYesNo = ENUM_YES_NO.NO Then
                             GoTo IzDirektPrinta
                         End If
                     End If

@@ -79,7 +79,7 @@ Partial Public Class FaktureForm
             Case 2
                 ' Serial-number tracking works only online (gOnlineOffLine = 1). Cases 2 and 10 to
                 ' 14 leave silently, while cases 23 and 31 show a message.
-                If gOnlineOffLine <> 1 Then Exit Sub
+                If gOnlineOffLine <> OnlineOffLine.OnLine Then Exit Sub
                 SetHourGlass(True)
                 Dim EvSerBr As New EvidencijaSerBrForm
                 With EvSerBr
@@ -184,7 +184,7 @@ Partial Public Class FaktureForm
                 ' The hourglass is cleared on both the success and the warning path.
                 SetHourGlass(False)
             Case 10
-                If gOnlineOffLine <> 1 Then Exit Sub
+                If gOnlineOffLine <> OnlineOffLine.OnLine Then Exit Sub
                 SetHourGlass(True)
                 Dim EvSerBr As New EvidencijaSerBrForm
                 With EvSerBr
@@ -199,7 +199,7 @@ Partial Public Class FaktureForm
                     .Show()
                 End With
             Case 11
-                If gOnlineOffLine <> 1 Then Exit Sub
+                If gOnlineOffLine <> OnlineOffLine.OnLine Then Exit Sub
                 SetHourGlass(True)
                 Dim EvSerBr As New EvidencijaSerBrForm
                 With EvSerBr
@@ -214,7 +214,7 @@ Partial Public Class FaktureForm
                     .Show()
                 End With
             Case 12
-                If gOnlineOffLine <> 1 Then Exit Sub
+                If gOnlineOffLine <> OnlineOffLine.OnLine Then Exit Sub
                 SetHourGlass(True)
                 Dim EvSerBr As New EvidencijaSerBrForm
                 With EvSerBr
@@ -229,7 +229,7 @@ Partial Public Class FaktureForm
                     .Show()
                 End With
             Case 13
-                If gOnlineOffLine <> 1 Then Exit Sub
+                If gOnlineOffLine <> OnlineOffLine.OnLine Then Exit Sub
                 SetHourGlass(True)
                 Dim EvSerBr As New EvidencijaSerBrForm
                 With EvSerBr
@@ -244,7 +244,7 @@ Partial Public Class FaktureForm
                     .Show()
                 End With
             Case 14
-                If gOnlineOffLine <> 1 Then Exit Sub
+                If gOnlineOffLine <> OnlineOffLine.OnLine Then Exit Sub
                 SetHourGlass(True)
                 Dim EvSerBr As New EvidencijaSerBrForm
                 With EvSerBr
@@ -418,7 +418,7 @@ Partial Public Class FaktureForm
                     FS.ShowDialog(Me)
                 End Using
             Case 23
-                If gOnlineOffLine <> 1 Then
+                If gOnlineOffLine <> OnlineOffLine.OnLine Then
                     OpcijaNijeDostupnaUOffLine()
                     Exit Sub
                 End If
@@ -436,13 +436,13 @@ Partial Public Class FaktureForm
                     .Show()
                 End With
             Case 24
-                If gOnlineOffLine <> 1 Then
+                If gOnlineOffLine <> OnlineOffLine.OnLine Then
                     OpcijaNijeDostupnaUOffLine()
                     Exit Sub
                 End If
                 ' Adding FEFO dates needs an online session and a Yes answer.
                 ShowYesNo(LR(3066, -1), LR(1811, -1), LR(21, -1), False)
-                If gYesNo = 0 Then Exit Sub
+                If gYesNo = ENUM_YES_NO.NO Then Exit Sub
                 strResponse = classServisiRM.Fakture_DodavanjeRokovaFEFO(GVZag.GetFocusedRowCellValue(colRMZ_ID))
                 ' A non-blank response is parsed and shown in a notepad window. A blank one means
                 ' success.
@@ -528,12 +528,12 @@ Partial Public Class FaktureForm
                 ' Bulk delete is refused when myPRIKAZ is 1, refused offline with a message, and
                 ' needs a Yes answer before anything is deleted.
                 If myPRIKAZ = 1 Then Exit Sub
-                If gOnlineOffLine <> 1 Then
+                If gOnlineOffLine <> OnlineOffLine.OnLine Then
                     OpcijaNijeDostupnaUOffLine()
                     Exit Sub
                 End If
                 ShowYesNo(LR(159, -1), LR(3210, -1), LR(21, -1), False)
-                If gYesNo = 0 Then Exit Sub
+                If gYesNo = ENUM_YES_NO.NO Then Exit Sub
                 SetHourGlass(True)
                 Dim tmpStr As String = ""
                 ' Joins the IDs of every row the view currently holds into one comma-separated
@@ -562,7 +562,7 @@ Partial Public Class FaktureForm
                 IO.File.WriteAllBytes(SFD.FileName, ExportFakture2())
                 OKMessage("Gotovo!")
             Case 31
-                If gOnlineOffLine <> 1 Then
+                If gOnlineOffLine <> OnlineOffLine.OnLine Then
                     OpcijaNijeDostupnaUOffLine()
                     Exit Sub
                 End If

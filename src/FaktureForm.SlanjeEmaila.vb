@@ -329,7 +329,7 @@ Partial Public Class FaktureForm
 
         ' Only gOnlineOffLine = 1 opens the check; any other value shows the not-available
         ' message.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim provjeraForm As New ProvjeraPomEvidencijeForm With {.MdiParent = Me.MdiParent, .myZagID = CInt(GVZag.GetFocusedRowCellValue(colRMZ_ID))}
             provjeraForm.Show()
         Else
@@ -345,7 +345,7 @@ Partial Public Class FaktureForm
             ShowYesNo(LR(3138), LR(2154), LR(21), False)
             ' ShowYesNo leaves its answer in gYesNo; any nonzero value goes ahead with the
             ' settlement.
-            If gYesNo <> 0 Then
+            If gYesNo <> ENUM_YES_NO.NO Then
                 Dim KontoKupca As String = ""
                 cPartner = New classPartneri(CStr(GVZag.GetFocusedRowCellValue(colRMZ_PARTNER)))
                 ' Two tests choose among four accounts. Partner type "254" selects the

@@ -33,7 +33,7 @@ Partial Public Class FaktureForm
 
         ' Online, the line needs a saved header. A negative zagid is replaced by the focused
         ' header's id, and the save stops if that is negative too.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             If Me.zagid < 0 Then
                 Me.zagid = Me.GVZag.GetRowCellValue(Me.GVZag.FocusedRowHandle, Me.colRMZ_ID)
                 If Me.zagid < 0 Then
@@ -126,7 +126,7 @@ Partial Public Class FaktureForm
         ' thread.
         If Me.priDT IsNot Nothing Then Me.priDT.Clear()
 
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
 
 
             ' The stock check runs only online, for a positive quantity, on the three invoice
@@ -154,7 +154,7 @@ Partial Public Class FaktureForm
 
                                         If DaLiTrebaProvjeraKolicineFEFO3(Me.txtSifra.Text) Then
                                             ShowYesNo(LR(1504, -1), LR(1503, -1), LR(21, -1), False)
-                                            If gYesNo = 0 Then
+                                            If gYesNo = ENUM_YES_NO.NO Then
                                                 Return False
                                             End If
                                         End If
@@ -188,7 +188,7 @@ Partial Public Class FaktureForm
 
                                     If DaLiTrebaProvjeraKolicineFEFO3(Me.txtSifra.Text) Then
                                         ShowYesNo(LR(1504, -1), LR(1503, -1), LR(21, -1), False)
-                                        If gYesNo = 0 Then
+                                        If gYesNo = ENUM_YES_NO.NO Then
                                             Return False
                                         End If
                                     End If
@@ -225,7 +225,7 @@ Partial Public Class FaktureForm
 
                 If Me.deRokTrajanja.EditValue <= datumFakture Then
                     ShowYesNo("Datum Rok je stariji od Datuma Fakture", "Da li želite nastaviti?", "UPOZORENJE", False)
-                    If gYesNo = 0 Then
+                    If gYesNo = ENUM_YES_NO.NO Then
                         Return False
                     End If
                 End If
@@ -322,7 +322,7 @@ Partial Public Class FaktureForm
 
         End With
 
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
 
 
             Dim objD As New classRMSnimiStaAsync(Me, isNew, String.Empty, Me.clSta, Me.Name)

@@ -29,7 +29,7 @@ Partial Public Class FaktureForm
         End If
         ' The archive zone blocks only new documents and only when online. Existing ones can still
         ' be saved.
-        If GL_PRO = RadnaZonaProizvoda.Arhiva AndAlso isNew AndAlso gOnlineOffLine = 1 Then
+        If GL_PRO = RadnaZonaProizvoda.Arhiva AndAlso isNew AndAlso gOnlineOffLine = OnlineOffLine.OnLine Then
             WarningMessage("Arhivska verzija baze. Nije moguće kreirati nove fakture/predračune.")
             Return False
         End If
@@ -188,13 +188,13 @@ Partial Public Class FaktureForm
         ' Advance invoices are offered only for the first invoice kind, only for new documents and
         ' only online.
         If ComboVrstaFakture.SelectedIndex = 0 Then
-            If isNew AndAlso gOnlineOffLine = 1 Then
+            If isNew AndAlso gOnlineOffLine = OnlineOffLine.OnLine Then
                 Dim cnt As Integer = clZag.PostojiLiAvansnaFaktura(_Konto, txtKupac.Text, deDatum.EditValue)
 
                 If cnt > 0 Then
                     ShowYesNo(LR(2547), "", "Nordvik EDI", False)
                     ' ShowYesNo leaves the answer in gYesNo. Any non-zero value is taken as yes.
-                    If gYesNo <> 0 Then
+                    If gYesNo <> ENUM_YES_NO.NO Then
                         Using frmPregled As New FaktureSCHPregledForm With {
                                 .mySkladiste = _Konto,
                                 .myNaDan = deDatum.EditValue,
@@ -403,7 +403,7 @@ Partial Public Class FaktureForm
         ' thread finishes. SnimiZagEnd later finds that row by zagid (passed as oldID) and either
         ' replaces its ID with the saved one or deletes it. So zagid must identify the row
         ' uniquely until the callback arrives.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
 
             Dim Snimi As New classRMSnimiZagAsync(Me, isNew, clZag, Me.Name.ToLower, "", "")
             Snimi.iTip = 1
@@ -467,7 +467,7 @@ Partial Public Class FaktureForm
 
             ' Contract items are loaded only online, only for invoices, and only when a non-zero
             ' tender is chosen.
-            If gOnlineOffLine = 1 AndAlso
+            If gOnlineOffLine = OnlineOffLine.OnLine AndAlso
                         (vrstaDokumenta = VrsteDokumenata.MaloprodajneFakture Or
                         vrstaDokumenta = VrsteDokumenata.ProizvodneFakture Or
                         vrstaDokumenta = VrsteDokumenata.VeleprodajneFakture) AndAlso

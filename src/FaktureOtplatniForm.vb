@@ -243,7 +243,7 @@ Public Class FaktureOtplatniForm
         ' declined.
         If GView.RowCount > 0 Then
             ShowYesNo(LR(3197), LR(2154), LR(21), False)
-            If gYesNo = 0 Then
+            If gYesNo = ENUM_YES_NO.NO Then
                 Exit Sub
             End If
         End If
@@ -282,7 +282,7 @@ Public Class FaktureOtplatniForm
         ' With no rows there is nothing to delete, so no prompt is shown and no call is made.
         If GView.RowCount > 0 Then
             ShowYesNo(LR(159) & " " & LR(3194) & ".", LR(2154), LR(159), False)
-            If gYesNo = 0 Then
+            If gYesNo = ENUM_YES_NO.NO Then
                 Exit Sub
             End If
             Dim cloudR As New CloudRM.CloudRMClient

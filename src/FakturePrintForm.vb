@@ -763,7 +763,7 @@ Public Class FakturePrintForm
             ' A non-empty myBF means this document already has a fiscal receipt, so only a
             ' duplicate can be printed. A gYesNo of 0 ends without printing.
             ShowYesNo(LR(1788, True), LR(1789, True), LR(20, True), False)  ' Ovaj dokument je fiskalizovan. Postoji BF/RF.Da li želite dupikat za " / " Da / Ne 
-            If gYesNo = 0 Then Exit Sub
+            If gYesNo = ENUM_YES_NO.NO Then Exit Sub
             bMyDuplikat = True
         End If
 

@@ -210,7 +210,7 @@ Partial Public Class FaktureSchedule
         red("DD") = "Dnevnik"
         red("Naziv") = LR(2098)
         xDTGodine.Rows.Add(red)
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim clCboGodine As New classRMZag
             clCboGodine.ClientForm = Me
             clCboGodine.P09_RMZ_VD = vrstaDokumenta
@@ -269,7 +269,7 @@ Partial Public Class FaktureSchedule
 
     Private Sub PrikaziInfoProdajeArtikla(ByVal iTip As Short, ByVal zaSifru As String)
         If String.IsNullOrEmpty(txtSifra.Text) Then Exit Sub
-        If gOnlineOffLine <> 1 Then Exit Sub
+        If gOnlineOffLine <> OnlineOffLine.OnLine Then Exit Sub
         Dim wRMS As New classRMSta(Me, "InfoArtikla", Name)
         wRMS.P01_RMS_ID = staid
         wRMS.P03_RMS_SIFRA = zaSifru
@@ -450,7 +450,7 @@ Partial Public Class FaktureSchedule
 #End Region
 
     Private Sub lblSifra_Click(sender As Object, e As EventArgs) Handles lblSifra.Click
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             If String.IsNullOrWhiteSpace(txtSifra.Text) Then Exit Sub
             SetHourGlass(True)
             Dim wForm = New RMArtikalInfoForm

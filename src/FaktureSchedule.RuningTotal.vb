@@ -407,7 +407,7 @@ Partial Public Class FaktureSchedule
             If NovaSifra Then
               ShowYesNo(LR(1502, -1), LR(1503, -1), LR(21, -1), False)
               ' When gYesNo is 0, the field is cleared and validation is cancelled.
-              If gYesNo = 0 Then
+              If gYesNo = ENUM_YES_NO.NO Then
                 txtArtikl.EditValue = String.Empty
                 lbnNaziv.Text = String.Empty
                 lbnKataloski.Text = String.Empty

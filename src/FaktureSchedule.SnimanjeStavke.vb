@@ -19,7 +19,7 @@ Partial Public Class FaktureSchedule
             Return False
         End If
 
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             ' In online mode a negative zagid means the header has no stored ID yet. The ID is
             ' read from the focused header row. If that is still negative, no line may be added.
             If zagid < 0 Then
@@ -171,7 +171,7 @@ Partial Public Class FaktureSchedule
 
         ' The save runs on a background thread, and its result comes back through SnimiStaEnd.
         ' When not online nothing is written here, yet the method still returns True.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim snimanjeRMS As New classSCHSniniStaAsync(Me, isNew, clSta, Name)
             snimanjeRMS.oldID = staid
             Dim thSnimanjeRMS As New System.Threading.ThreadStart(AddressOf snimanjeRMS.SnimiSta)

@@ -374,7 +374,7 @@ Partial Public Class FaktureSchedule
         dtRecurent.Rows.Add(newRow)
 
         'call to sproc
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             ' The save runs on a background thread only when gOnlineOffLine is 1. Otherwise
             ' nothing is sent, but the grid below is still updated.
             Dim thIspred As New classSCHSnimiZagAsync(Me, isNew, clZag, Me.Name.ToLower)

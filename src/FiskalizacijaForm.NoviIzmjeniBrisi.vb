@@ -430,7 +430,7 @@ Partial Public Class FiskalizacijaForm
             R2 = "ID:" & GView.GetRowCellValue(GView.FocusedRowHandle, colID) & "  IBFU (" & GView.GetRowCellValue(GView.FocusedRowHandle, colIBFU) & ") " & GView.GetRowCellValue(GView.FocusedRowHandle, colP_NAZIV)
             ' gYesNo holds the answer from this dialog, and 0 means the user declined.
             ShowYesNo(LR(2362, -1) & " " & R2, "", LR(21, -1), False)
-            If gYesNo = 0 Then Exit Sub
+            If gYesNo = ENUM_YES_NO.NO Then Exit Sub
 
             myRowIndex = GView.FocusedRowHandle
 

@@ -134,7 +134,7 @@ Partial Public Class FiskalizacijaForm
 
             ShowYesNo("Folder već postoji.", "Da li želite samo formirati Novi Ugovor?", "PODVRDA", False)
 
-            If gYesNo = 0 Then
+            If gYesNo = ENUM_YES_NO.NO Then
                 Exit Sub
             Else
                 gSkip = True
@@ -391,7 +391,7 @@ Partial Public Class FiskalizacijaForm
         ' A wrong IBFU length is only a warning; the user may save anyway.
         If txtIBFU.Text.Length <> 8 Then
             ShowYesNo("IBFU nije ispravan. Dužina nije 8.", "Da li želite nastaviti?", "UPOZORENJE", False)
-            If gYesNo = 0 Then
+            If gYesNo = ENUM_YES_NO.NO Then
                 Exit Sub
             End If
         End If

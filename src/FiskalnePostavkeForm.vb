@@ -206,7 +206,7 @@ Public Class FiskalnePostavkeForm
         ShowYesNo("Da li ste sigurni da želite odštampati dnevni izvještaj i zaključiti fiskalni uređaj", "", "lorneTra EDI", False)
         ' The daily report closes the fiscal day on the device, so it runs only after the user
         ' confirms. A nonzero gYesNo means yes.
-        If gYesNo <> 0 Then
+        If gYesNo <> ENUM_YES_NO.NO Then
             Select Case rgPrinteri.EditValue
                 Case 0  'Tring
                     DnevniIzvjestaj_TRING()

@@ -208,7 +208,7 @@ Partial Public Class GKDnevniForm
     ''' refreshes the to-do list in the background. Refused offline, as in the fixed-assets journal.
     ''' </summary>
     Private Sub Knjizi()
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             WarningMessage(LR(2746, -1))
             Exit Sub
         End If
@@ -238,7 +238,7 @@ Partial Public Class GKDnevniForm
             Return False
         End If
         ShowYesNo(If(Broj = 1, LR(2362, -1) & " " & Opis, LR(PitanjeZaVise, -1)), "", LR(21, -1), False)
-        Return gYesNo <> 0
+        Return gYesNo <> ENUM_YES_NO.NO
     End Function
 
     ''' <summary>Deletes the selected orders of the tree (CloudGK BrisiNalog, from the journal) and reloads the tree and the lines.</summary>

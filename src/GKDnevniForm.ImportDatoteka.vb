@@ -111,7 +111,7 @@ Partial Public Class GKDnevniForm
                 ElseIf BrojGreskaZaglavlje > 0 Then
                     ShowYesNo(LR(624), LR(625), LR(21))
                     ' A zero in gYesNo after the prompt cancels without importing.
-                    If gYesNo = 0 Then Exit Sub
+                    If gYesNo = ENUM_YES_NO.NO Then Exit Sub
                     If classGKDnevni.ImportNaloga(dsNaloga, False, False) Then
                         ObradiProcesiraniFajl(fajl)
                         '-'
@@ -171,7 +171,7 @@ Partial Public Class GKDnevniForm
 
     Private Sub Import_XLSX()
         ' Any value other than 1 shows the offline notice instead of the Excel import.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Using FRM As New RMUpitnaImportExcel
                 FRM.mySkladiste = 0
                 FRM.myVS = 0    'Mora biti nula, inace radi prenos u drugo skladiste

@@ -442,7 +442,7 @@ Partial Public Class GKDnevniForm
     ''' </summary>
     Friend Sub SnimiStavkuThreadStart(ByVal isNew As Boolean, ByVal drow As DataRow)
 
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim snimiStavkuObjekat As New classSnimiGKDnevni(fGKDnevni, isNew, Drow_DS(drow, False))
             SnimiGKDnevniThread = New Thread(AddressOf snimiStavkuObjekat.SnimiStavku)
             SnimiGKDnevniThread.Name = "SnimiGKDnevni"

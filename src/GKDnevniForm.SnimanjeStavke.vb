@@ -14,7 +14,7 @@ Partial Public Class GKDnevniForm
                                     ByVal drow As DataRow) As Integer
         Dim result As Integer = 0
 
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim rowIndeksa As Integer = GView.LocateByValue(0, colGKM_ID, drow("GKM_ID"))
             Dim classSnimiSync As classSnimiGKDnevni
 

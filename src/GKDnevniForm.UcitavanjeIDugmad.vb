@@ -94,7 +94,7 @@ Partial Public Class GKDnevniForm
         ' can skip the changes caused by filling the controls.
         isLoading = True
         ' The master cache is built and merged only in offline mode.
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             classGKDnevni.cachoGKMaster_CreateStructure()
             Try
 

@@ -311,7 +311,7 @@ Public Class GKImportNaloga
                     ShowYesNo(LR(624, -1), LR(625, -1), LR(21, -1), False)
                     ' A zero answer leaves the dialog open with the data loaded, so nothing is
                     ' overwritten.
-                    If gYesNo = 0 Then Exit Sub
+                    If gYesNo = ENUM_YES_NO.NO Then Exit Sub
                     If classGKDnevni.ImportNaloga(tmpDS, False, False) Then
                         RenameProcesiraniFajl(txtFile.Text)
                         Dim GodinaNalog As String = LookUpVN.EditValue & "-" & txtBrojNaloga.Text & "-" & tGodina
@@ -329,7 +329,7 @@ Public Class GKImportNaloga
                     End If
                 ElseIf PostojiisRNC > 0 Then
                     ShowYesNo(LR(624, -1), LR(625, -1), LR(21, -1), False)
-                    If gYesNo = 0 Then Exit Sub
+                    If gYesNo = ENUM_YES_NO.NO Then Exit Sub
                     If classGKDnevni.ImportNaloga(tmpDS, False, ceProsireniFormat.Checked) Then
                         Dim GodinaNalog As String = LookUpVN.EditValue & "-" & txtBrojNaloga.Text & "-" & tGodina
                         _PopulateGKDnevniCallback(100, GodinaNalog, LookUpVN.EditValue, txtBrojNaloga.Text, deDatumNaloga.EditValue, tGodina)

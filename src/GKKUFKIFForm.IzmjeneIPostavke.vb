@@ -68,7 +68,7 @@ Partial Public Class GKKUFKIFForm
 
                 ShowYesNo(LR(3355, -1), LR(1811, -1), "lorneTra EDI", False)
                 ' A gYesNo of 0 means the user declined, so nothing is changed.
-                If gYesNo = 0 Then
+                If gYesNo = ENUM_YES_NO.NO Then
                     cboOpcije.EditValue = Nothing
                     Exit Sub
                 End If

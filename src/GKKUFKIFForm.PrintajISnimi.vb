@@ -219,7 +219,7 @@ Partial Public Class GKKUFKIFForm
         If GView.RowCount > 0 Then
             Dim view As ColumnView = CType(GCC.FocusedView, ColumnView)
             Dim MyDocName = NullToPrazno(CType(view.GetRowCellValue(view.FocusedRowHandle, colGKM_DDC), Object).ToString)
-            If gOnlineOffLine = 1 Then
+            If gOnlineOffLine = OnlineOffLine.OnLine Then
                 If MyDocName = "" Then
                     cm_new.Enabled = True
                     cm_view.Enabled = False

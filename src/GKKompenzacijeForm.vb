@@ -146,7 +146,7 @@ Public Class GKKompenzacijeForm
     Private Sub btnBrisi_Click(sender As Object, e As EventArgs) Handles btnBrisi.Click
         If myID = 0 Then Exit Sub
         ShowYesNo(LR(2362, -1) & " " & txtBroj.Text & "?", "", LR(21, -1), False)
-        If gYesNo <> 1 Then Exit Sub
+        If gYesNo <> ENUM_YES_NO.YES Then Exit Sub
         Try
             Dim xws = Klijent()
             xws.Kompenzacije_Brisi(gFirmaGUID, myID)

@@ -96,7 +96,7 @@ Public Class GKKreatorIzvjestajaForm
         Dim ime As String = Naziv()
         If ime = "" Then Exit Sub
         ShowYesNo(LR(2362, -1) & " " & ime & "?", "", LR(21, -1), False)
-        If gYesNo <> 1 Then Exit Sub
+        If gYesNo <> ENUM_YES_NO.YES Then Exit Sub
         Try
             Dim xws = Klijent()
             Dim poruka As String = xws.KI_Delete(gFirmaGUID, ime)

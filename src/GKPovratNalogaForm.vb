@@ -125,7 +125,7 @@ Public Class GKPovratNalogaForm
         Dim red As DataRow = GVNalozi.GetFocusedDataRow
         If red Is Nothing Then Exit Sub
         ShowYesNo("Povrat naloga " & NullToPrazno(Kolona(red, "VN")) & "-" & NullToPrazno(Kolona(red, "NALOG")) & "?", "", LR(21, -1), False)
-        If gYesNo <> 1 Then Exit Sub
+        If gYesNo <> ENUM_YES_NO.YES Then Exit Sub
         If VratiNalog() Then
             Sviraj("SNIMI")
             PopulateGrid()

@@ -252,7 +252,7 @@ Public Class GKPreknjizavanje
 
         If Not String.IsNullOrWhiteSpace(CStr(myID)) Then
             ShowYesNo(LR(2362, -1) & " " & GView.GetRowCellValue(GView.FocusedRowHandle, colPRE_SAKONTA) & " - " & GView.GetRowCellValue(GView.FocusedRowHandle, colPRE_NAKONTO), "", LR(21, -1), False)
-            If gYesNo = 0 Then Exit Sub
+            If gYesNo = ENUM_YES_NO.NO Then Exit Sub
             myRowIndex = GView.FocusedRowHandle
             isDeleted = classGKDnevni.Preknjizavanje_Brisi(myID)
         End If

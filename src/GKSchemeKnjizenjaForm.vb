@@ -99,7 +99,7 @@ TryAgain:
         End If
         ' Applied after the row-count check, so missing GK rights or offline mode (gOnlineOffLine
         ' = 0) always wins. btnPrintaj is left alone because in edit mode it is the save button.
-        If GetUser.UserRights.Item(gFirmaGUID).mnuGK < 1 Or gOnlineOffLine = 0 Then
+        If GetUser.UserRights.Item(gFirmaGUID).mnuGK < 1 Or gOnlineOffLine = OnlineOffLine.OffLine Then
             Me.btnIzmjeni.Enabled = False
             Me.btnBrisi.Enabled = False
             Me.btnNovi.Enabled = False
@@ -377,7 +377,7 @@ TryAgain:
             If myID <> 0 Then
                 ShowYesNo(LR(2362, -1) & " " & Me.GView.GetRowCellValue(Me.GView.FocusedRowHandle, Me.colSH_Template), "", LR(21, -1), False)
                 ' ShowYesNo reports the answer through gYesNo; any non-zero value counts as yes.
-                If gYesNo <> 0 Then
+                If gYesNo <> ENUM_YES_NO.NO Then
                     myRowIndex = Me.GView.FocusedRowHandle
                     If classGKDnevni.BrisiShemuKnjizenja(myID) Then
                         ' The grid row is removed and focus moved one row up, or kept on the first

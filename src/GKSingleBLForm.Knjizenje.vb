@@ -233,7 +233,7 @@ Partial Public Class GKSingleBLForm
             ' order to this date before posting.
             If classGKSingle.ProvjeraDatumaNaloga(Me.LookUpVN.EditValue, Me.txtBrojNaloga.Text, Year(Me.deDatumNaloga.EditValue), Me.deDatumNaloga.EditValue) Then
                 ShowYesNo(LR(448, -1), LR(449, -1), LR(21, -1), False) 'Naloga za GK postoje u više mjeseci.;Postavi datum svih naloga na proizvoljan datum?
-                If gYesNo = 0 Then
+                If gYesNo = ENUM_YES_NO.NO Then
                     Me.deDatumNaloga.Focus()
                     lOK = False
                     Return lOK
@@ -717,10 +717,10 @@ Partial Public Class GKSingleBLForm
     End Sub
 
     Private Sub btnSnimi_Click(sender As Object, e As EventArgs) Handles btnSnimi.Click
-        If GL_PRO = 0 AndAlso gOnlineOffLine = 1 Then
+        If GL_PRO = 0 AndAlso gOnlineOffLine = OnlineOffLine.OnLine Then
             ' Saving to this database goes ahead only if the user confirms; gYesNo of 0 stops here.
             ShowYesNo("Ovo je ARHIVSKA verzija baze.", "Da li ste sigurni da želite nastaviti?", "lorneTra EDI", True)
-            If gYesNo = 0 Then Exit Sub
+            If gYesNo = ENUM_YES_NO.NO Then Exit Sub
         End If
 
         If Knjizenje() Then _BrojStavki += 1

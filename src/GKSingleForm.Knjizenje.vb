@@ -197,7 +197,7 @@ Partial Public Class GKSingleForm
         ' voucher date.
         If fGKDnevni.ProvjeraDatumaNalogaIzSingle(tmpVN, deDatumNaloga.EditValue) Then
             ShowYesNo(LR(448, -1), LR(449, -1), LR(21, -1), False)
-            If gYesNo = 0 Then
+            If gYesNo = ENUM_YES_NO.NO Then
                 deDatumNaloga.Focus()
                 bOK = False
                 Return bOK
@@ -298,7 +298,7 @@ Partial Public Class GKSingleForm
                 ' through to the save.
                 If Math.Abs((nDuguje - nOsnovica) - (nPDV + nOsnovica0)) > 0.02D Then
                     ShowYesNo(LR(3049, -1), LR(1229, -1), LR(21, -1), False)
-                    If gYesNo = 0 Then
+                    If gYesNo = ENUM_YES_NO.NO Then
                         ceOsnovicaUlaz.Focus()
                         bOK = False
                         Return bOK

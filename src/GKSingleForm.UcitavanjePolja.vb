@@ -370,11 +370,11 @@ Partial Public Class GKSingleForm
 
     Private Sub btnSnimi_Click(sender As Object, e As EventArgs) Handles btnSnimi.Click
 
-        If GL_PRO = 0 AndAlso gOnlineOffLine = 1 Then
+        If GL_PRO = 0 AndAlso gOnlineOffLine = OnlineOffLine.OnLine Then
             ' Saving to this database goes ahead only if the user confirms; gYesNo of 0 stops
             ' here.
             ShowYesNo("Ovo je ARHIVSKA verzija baze.", "Da li ste sigurni da želite nastaviti?", "lorneTra EDI", True)
-            If gYesNo = 0 Then Exit Sub
+            If gYesNo = ENUM_YES_NO.NO Then Exit Sub
         End If
 
         If Knjizenje(True) Then _BrojStavki += 1

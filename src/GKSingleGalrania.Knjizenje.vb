@@ -321,7 +321,7 @@ Partial Public Class GKSingleGalrania
         ' order to this date before saving.
         If fGKDnevni.ProvjeraDatumaNalogaIzSingle(BrojNaloga, CDate(deDatumNaloga.EditValue)) Then
             ShowYesNo(LR(448), LR(449), LR(21))
-            If gYesNo = 0 Then
+            If gYesNo = ENUM_YES_NO.NO Then
                 deDatumNaloga.Focus()
                 data = False
                 Return data
@@ -347,7 +347,7 @@ Partial Public Class GKSingleGalrania
             If CDec(ceDuguje.EditValue) = 0.01 Then
                 If NullToNula(LookUpPDVKnjiga.EditValue) = 1977 Then
                     ShowYesNo(LR(3357), LR(1229), LR(21))
-                    If gYesNo <> 0 Then
+                    If gYesNo <> ENUM_YES_NO.NO Then
                         ceDuguje.EditValue = FMDec(0, 2)
                         intVrstaUnosa = 42
                     End If
@@ -357,7 +357,7 @@ Partial Public Class GKSingleGalrania
             If CDec(cePotrazuje.EditValue) = 0.01 Then
                 If NullToNula(LookUpPDVKnjiga.EditValue) = 1973 Then
                     ShowYesNo(LR(3359), LR(1229), LR(21))
-                    If gYesNo <> 0 Then
+                    If gYesNo <> ENUM_YES_NO.NO Then
                         cePotrazuje.EditValue = FMDec(0, 2)
                         intVrstaUnosa = 43
                     End If

@@ -229,7 +229,7 @@ Partial Public Class GKSingleReal
         ' "Yes" rewrites the order date for every line of that order.
         If fGKDnevni.ProvjeraDatumaNalogaIzSingle(NK_VG, CDate(deDatumNaloga.EditValue)) Then
             ShowYesNo(LR(448), LR(449), LR(21), False)
-            If gYesNo = 0 Then 'ne mijenjam ništa
+            If gYesNo = ENUM_YES_NO.NO Then 'ne mijenjam ništa
                 deDatumNaloga.Focus()
                 Povratak = False
                 Return Povratak

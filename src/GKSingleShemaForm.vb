@@ -287,7 +287,7 @@ Public Class GKSingleShemaForm
         ' answer calls PromjeniDatumNaloga with the same order key and date before posting.
         If classGKSingle.ProvjeraDatumaNaloga(LookUpVN.EditValue, txtBrojNaloga.Text, Year(deDatumNaloga.EditValue), deDatumNaloga.EditValue) Then
             ShowYesNo(LR(448, -1), LR(449, -1), LR(21, -1), False)
-            If gYesNo = 0 Then
+            If gYesNo = ENUM_YES_NO.NO Then
                 deDatumNaloga.Focus()
                 Exit Sub
             Else

@@ -398,7 +398,7 @@ Public Class HotelZurnalForm
 
         ShowYesNo("Budite pažljivi. Status će se promijeniti za sve zapise na ekranu. Da li ste sigurni da želite nastaviti?", "", "POTVRDA", False)
         ' gYesNo = 0 means the user answered No.
-        If (gYesNo = 0) Then
+        If (gYesNo = ENUM_YES_NO.NO) Then
             Exit Sub
         End If
 
@@ -704,7 +704,7 @@ Public Class HotelZurnalForm
         Else
 
             ShowYesNo(LR(2362, -1) & " " & Z_ID & " - " & GView.GetRowCellValue(GView.FocusedRowHandle, colZ_OPIS), "", LR(21, -1), False)
-            If gYesNo <> 0 Then
+            If gYesNo <> ENUM_YES_NO.NO Then
 
                 'brisem
                 vr0 = GView.FocusedRowHandle
@@ -832,14 +832,14 @@ Public Class HotelZurnalForm
             ' general ledger, so the user is asked before continuing.
             If (Not (NullToPrazno(GView.GetRowCellValue(0, colZ_VN)) = "")) Then
                 ShowYesNo("Ovaj žurnal je već knjižen u Glavnu Knjigu.", "Da li ste sigurni da želite nastaviti?", "POTVRDA", False)
-                If gYesNo = 0 Then
+                If gYesNo = ENUM_YES_NO.NO Then
                     Exit Sub
                 End If
             End If
         End If
 
         ShowYesNo("Ova opcija će osježiti žurnal na odabrani dan (" & FormatDateTime(Datum, 2) & "). Svi zapisi u žurnalu na ovaj dan će biti prethodno obrisani (osim Extra i Blagajne).", "Da li ste sigurni da želite nastaviti?", "POTVRDA", False)
-        If (gYesNo = 0) Then
+        If (gYesNo = ENUM_YES_NO.NO) Then
             Exit Sub
         End If
 
@@ -880,7 +880,7 @@ Public Class HotelZurnalForm
 
         If (Not (NullToPrazno(GView.GetRowCellValue(0, colZ_VN)) = "")) Then
             ShowYesNo("Ovaj žurnal je već knjižen u Glavnu Knjigu.", "Da li ste sigurni da želite nastaviti?", "POTVRDA", False)
-            If gYesNo = 0 Then
+            If gYesNo = ENUM_YES_NO.NO Then
                 Exit Sub
             End If
         End If

@@ -778,7 +778,7 @@ Public Class IndividualnaPotrosnjaForm
 
             ShowYesNo(String.Format("{0} {1}", LR(2362, -1), ""), "", LR(21, -1), False)
 
-            If gYesNo = 0 Then Exit Sub
+            If gYesNo = ENUM_YES_NO.NO Then Exit Sub
 
             Dim client As New CloudRealEstate.CloudRealClient
 

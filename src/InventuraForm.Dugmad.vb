@@ -339,7 +339,7 @@ Partial Public Class InventuraForm
 
         ' Online mode saves through a background thread. Otherwise the row goes into the local
         ' cache, and the cache is written out with XML_Sync.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim snimanjeZag As New classRMSnimiZagAsync(Me, isNew, clZag, Name.ToLower, "", "")
             snimanjeZag.iTip = 0
             snimanjeZag.pomocniDT = Nothing
@@ -539,7 +539,7 @@ Partial Public Class InventuraForm
         End With
 
 
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim snimanjeSta As New classRMSnimiStaAsync(Me, isNew, String.Empty, clSta, Name)
             snimanjeSta.iTip = 0
             snimanjeSta.pomocniDS = Nothing

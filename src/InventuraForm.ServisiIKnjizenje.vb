@@ -269,7 +269,7 @@ Partial Public Class InventuraForm
 
         ' Posting needs gOnlineOffLine = 1. A value of 0 shows a warning, and any other value
         ' exits without a message.
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             WarningMessage(LR(2746, -1))
             Exit Sub
         End If
@@ -277,7 +277,7 @@ Partial Public Class InventuraForm
         If GVZag.FocusedRowHandle = GridControl.InvalidRowHandle Or GVZag.FocusedRowHandle = GridControl.AutoFilterRowHandle Then Exit Sub
         If btnKnjizi.Enabled = False Then Exit Sub
 
-        If gOnlineOffLine <> 1 Then
+        If gOnlineOffLine <> OnlineOffLine.OnLine Then
             Exit Sub
         End If
 

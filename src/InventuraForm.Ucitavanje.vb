@@ -13,7 +13,7 @@ Partial Public Class InventuraForm
 
         ' Offline mode (gOnlineOffLine = 0) works from the cached RM data. A failed merge is
         ' swallowed, and the form opens with whatever the offline cache already held.
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             Try
                 classRMOffLine.cachoRM.Merge(XML_Cache("RM").Copy)
             Catch ex As Exception
@@ -404,7 +404,7 @@ Partial Public Class InventuraForm
 
         ' Online, the years are loaded on a background thread, which hands its table to
         ' DisplayDataGodine when done. The lookup is bound straight away and fills in later.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
 
             Dim clsO As New classRMZag
             clsO.ClientForm = Me

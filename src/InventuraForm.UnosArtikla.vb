@@ -190,7 +190,7 @@ Partial Public Class InventuraForm
                             ShowYesNo(LR(1502), LR(1503), LR(21))
                             ' A gYesNo of 0 means the duplicate was refused. The code is cleared
                             ' and the focus stays in the field.
-                            If gYesNo = 0 Then
+                            If gYesNo = ENUM_YES_NO.NO Then
                                 txt.EditValue = String.Empty
                                 lbnSifra.Text = String.Empty
                                 e.Cancel = True
@@ -292,7 +292,7 @@ Partial Public Class InventuraForm
         End If
     End Sub
     Private Sub PopulateStanjaSaldoArtiklaPoSkladistima(ByVal ZaSifru As String)
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             ' Items of kind "347" show zero stock without starting the background query.
             If myArtikalStruktura.Vrsta = "347" Then
                 txtKnjigStanje.Text = FMDec(0, gK)

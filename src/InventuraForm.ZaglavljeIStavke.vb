@@ -285,7 +285,7 @@ Partial Public Class InventuraForm
 
         If GVZag.FocusedRowHandle = Integer.MinValue Or GVZag.FocusedRowHandle = Integer.MinValue + 2 Then Exit Sub
 
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             OpcijaNijeDostupnaUOffLine()
             Exit Sub
         End If
@@ -367,7 +367,7 @@ Partial Public Class InventuraForm
         ' stop here.
         If GVSta.FocusedRowHandle = Integer.MinValue Or GVSta.FocusedRowHandle = Integer.MinValue + 2 Then Exit Sub
 
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             OpcijaNijeDostupnaUOffLine()
             Exit Sub
         End If

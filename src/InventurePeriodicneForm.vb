@@ -39,7 +39,7 @@ Public Class InventurePeriodicneForm
 
     ' When gOnlineOffLine is 0, cached RM data is merged into classRMOffLine.cachoRM. Any failure
     ' is ignored so the form still opens.
-    If gOnlineOffLine = 0 Then
+    If gOnlineOffLine = OnlineOffLine.OffLine Then
       Try
         classRMOffLine.cachoRM.Merge(XML_Cache("RM").Copy)
       Catch ex As Exception
@@ -635,7 +635,7 @@ Public Class InventurePeriodicneForm
     End Select
 
     ' 0 means the user answered No.
-    If gYesNo = 0 Then
+    If gYesNo = ENUM_YES_NO.NO Then
       Return
     End If
 
@@ -706,7 +706,7 @@ Public Class InventurePeriodicneForm
         Return
     End Select
 
-    If gYesNo = 0 Then
+    If gYesNo = ENUM_YES_NO.NO Then
       Return
     End If
 

@@ -141,7 +141,7 @@ Public Class KalkulacijaRasporedPRI
         Try
             ' Only online mode calls the service. Otherwise dtKalk stays Nothing and both grids
             ' stay empty.
-            If gOnlineOffLine = 1 Then
+            If gOnlineOffLine = OnlineOffLine.OnLine Then
                 ds = servisRMS.Kalkulacija_RasporedNenarucenihGrid(gFirmaGUID, myZagID, myDobavljac)
                 servisRMS.Close()
             End If
@@ -235,7 +235,7 @@ Public Class KalkulacijaRasporedPRI
         servisRMS.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudRMServisi"))
 
         Try
-            If gOnlineOffLine = 1 Then
+            If gOnlineOffLine = OnlineOffLine.OnLine Then
                 dtStanja = servisRMS.ArtikalInfoPoDokumentu(gFirmaGUID, Me.mynizPLU, False, New Guid(GetUser().UserID), errMsg)
                 servisRMS.Close()
                 success = True

@@ -101,7 +101,7 @@ Partial Public Class KalkulacijeForm
 #Region "Handlers"
     ''' <summary>The Excel import with bar codes in column A (the third simple import of the menu).</summary>
     Private Sub btnImportExcelBarKod_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnImportExcelBarKod.ItemClick
-        If gOnlineOffLine <> 1 Then OpcijaNijeDostupnaUOffLine() : Exit Sub
+        If gOnlineOffLine <> OnlineOffLine.OnLine Then OpcijaNijeDostupnaUOffLine() : Exit Sub
         If GVZag.FocusedRowHandle = Int32.MinValue Or GVZag.FocusedRowHandle = Int32.MinValue + 2 Then Exit Sub
         Using frmImport As New RMUpitnaImportExcel With {.mySkladiste = _Konto, .myVS = VrstaSkladista, .myZagID = GVZag.GetFocusedRowCellValue(colRMZ_ID),
                                                           .CallBackExcel = AddressOf ExcellCallBack_SimpleBarKod,

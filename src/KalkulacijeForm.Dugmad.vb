@@ -338,7 +338,7 @@ Partial Public Class KalkulacijeForm
     Private Sub btnImportGS_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnImportGS.ItemClick
 
         ' Import works only when gOnlineOffLine is 1; otherwise the offline notice is shown.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             If Not (GVZag.FocusedRowHandle = GridControl.InvalidRowHandle Or GVZag.FocusedRowHandle = GridControl.AutoFilterRowHandle) Then
 
                 OpenFD.DefaultExt = "xml"
@@ -394,7 +394,7 @@ Partial Public Class KalkulacijeForm
 
     Private Sub btnProvjeraPrijeImportaGS_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnProvjeraPrijeImportaGS.ItemClick
 
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             If Not (GVZag.FocusedRowHandle = GridControl.InvalidRowHandle Or GVZag.FocusedRowHandle = GridControl.AutoFilterRowHandle) Then
 
                 OpenFD.DefaultExt = "xml"
@@ -605,7 +605,7 @@ Partial Public Class KalkulacijeForm
 
     Private Sub btnImportRENNOVEL_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnImportRENNOVEL.ItemClick
 
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             If Not (GVZag.FocusedRowHandle = GridControl.InvalidRowHandle Or GVZag.FocusedRowHandle = GridControl.AutoFilterRowHandle) Then
 
                 Using frmRMRennovele As New RMUpitnaImportExcel
@@ -696,7 +696,7 @@ Partial Public Class KalkulacijeForm
     End Sub
 
     Private Sub btnImportZalrario_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnImportZalrario.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             If Not (GVZag.FocusedRowHandle = GridControl.InvalidRowHandle Or GVZag.FocusedRowHandle = GridControl.AutoFilterRowHandle) Then
 
                 OpenFD.DefaultExt = "csv"
@@ -722,7 +722,7 @@ Partial Public Class KalkulacijeForm
 
 
     Private Sub btnImportYamamay_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnImportYamamay.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             If Not (GVZag.FocusedRowHandle = GridControl.InvalidRowHandle Or GVZag.FocusedRowHandle = GridControl.AutoFilterRowHandle) Then
 
                 OpenFD.DefaultExt = "csv"

@@ -27,7 +27,7 @@ Partial Public Class KalkulacijeForm
     Private Sub btnImportTekDok_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnImportTekDok.ItemClick
         ' Importing is only offered when gOnlineOffLine is 1. In every other mode the user only
         ' gets the not-available message.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             ' A focus handle of Integer.MinValue means no row is focused. Neither that nor the
             ' auto-filter row is a header to import into.
             If (GVZag.FocusedRowHandle = Integer.MinValue Or GVZag.FocusedRowHandle = GridControl.AutoFilterRowHandle) Then Return

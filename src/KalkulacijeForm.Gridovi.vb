@@ -412,7 +412,7 @@ Partial Public Class KalkulacijeForm
                 LoadZavisnihTroskovaStavkaAsync(GVZag.GetRowCellValue(e.FocusedRowHandle, colRMZ_ID))
                 ' Contract items are loaded only in online mode (gOnlineOffLine = 1) and only for
                 ' headers with a non-zero contract ID.
-                If gOnlineOffLine = 1 AndAlso GVZag.GetRowCellValue(e.FocusedRowHandle, colRMZ_REAL_UGOVORID) <> 0 Then
+                If gOnlineOffLine = OnlineOffLine.OnLine AndAlso GVZag.GetRowCellValue(e.FocusedRowHandle, colRMZ_REAL_UGOVORID) <> 0 Then
                     NapuniUgovorneStavke(GVZag.GetRowCellValue(e.FocusedRowHandle, colRMZ_REAL_UGOVORID))
                 End If
             Else

@@ -336,7 +336,7 @@ Partial Public Class KalkulacijeForm
 
         ' The web-service imports run only when gOnlineOffLine is 1. Any other value shows the
         ' offline notice.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             If Not (GVZag.FocusedRowHandle = Int32.MinValue Or GVZag.FocusedRowHandle = Int32.MinValue + 2) Then
 
                 Dim frmImport As New KalkImportTekDok With {.Owner = Me,
@@ -363,7 +363,7 @@ Partial Public Class KalkulacijeForm
 
     Private Sub btnImportExcel_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnImportExcel.ItemClick
 
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             If Not (GVZag.FocusedRowHandle = Int32.MinValue Or GVZag.FocusedRowHandle = Int32.MinValue + 2) Then
 
                 ' This form opens modal, so ExcellCallBack_Simple runs while the dialog is still
@@ -553,7 +553,7 @@ Partial Public Class KalkulacijeForm
 
     Private Sub btnImportExcelKataloski_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnImportExcelKataloski.ItemClick
 
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             If Not (GVZag.FocusedRowHandle = Int32.MinValue Or GVZag.FocusedRowHandle = Int32.MinValue + 2) Then
 
 
@@ -579,7 +579,7 @@ Partial Public Class KalkulacijeForm
 
     Private Sub btnImportJalteVex_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnImportJalteVex.ItemClick
 
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             If Not (GVZag.FocusedRowHandle = Int32.MinValue Or GVZag.FocusedRowHandle = Int32.MinValue + 2) Then
 
                 Using frmImport As New RMUpitnaImportExcel

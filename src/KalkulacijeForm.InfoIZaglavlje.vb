@@ -60,7 +60,7 @@ Partial Public Class KalkulacijeForm
     Private Sub PrikaziInfoZadnjaNabavaArtiklaAsync(iTip As Short, zaSifru As String)
         If String.IsNullOrEmpty(txtSifraA.Text) Then Return
         ' Only 1 starts the background query. Any other value just shows the offline text.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             ProgressStanja.Visible = True
             Application.DoEvents()
             Dim clRMSta As New classRMSta(Me, "ZadnjaNabava", Name)

@@ -15,7 +15,7 @@ Partial Public Class KalkulacijeForm
 
 
     Private Sub Knjizi()
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             WarningMessage(LR(2746, -1))
             Exit Sub
         End If
@@ -26,7 +26,7 @@ Partial Public Class KalkulacijeForm
         If Not btnKnjizi.Enabled Then Exit Sub
         ' Only mode 1 posts. Mode 0 is rejected above, and any other value returns without a
         ' message.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             ' A result of 1 ends the whole process: Application.Exit closes the forms and End
             ' stops execution at once.
             If MoguLiDodatiRekord() = 1 Then
@@ -52,7 +52,7 @@ Partial Public Class KalkulacijeForm
                 ShowYesNo(LR(1228, -1), msgAttachon, "lorneTra EDI", False)
                 ' ShowYesNo reports the answer through gYesNo. A value of 0 means the user
                 ' declined, so nothing is posted.
-                If gYesNo = 0 Then
+                If gYesNo = ENUM_YES_NO.NO Then
                     Exit Sub
                 End If
             End If

@@ -32,7 +32,7 @@ Partial Public Class KalkulacijeForm
         ' because the check cannot run.
         Dim provjera_FEFO As Boolean = True
         Dim Poruka_FEFO As String = ""
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             If GetFirma.PracenjeFEFO = 4 Then
                 Dim status As String = classServisiRM.FEFO4_ProvjeraUnesenePomocneEvidencije_Kalk_PRI(CInt(GVZag.GetRowCellValue(Me.GVZag.FocusedRowHandle, Me.colRMZ_ID)), 0, vrstaDokumenta)
                 If status <> "OK" Then
@@ -271,7 +271,7 @@ Partial Public Class KalkulacijeForm
     ''' rights 3 or 5.
     ''' </summary>
     Private Sub RasporedZavisnihTroskovaF()
-        If gOnlineOffLine <> 1 Then OpcijaNijeDostupnaUOffLine() : Exit Sub
+        If gOnlineOffLine <> OnlineOffLine.OnLine Then OpcijaNijeDostupnaUOffLine() : Exit Sub
 
         If trenutnoPravo <> PravaKorisnika.Novi_Izmjena And trenutnoPravo <> PravaKorisnika.Novi_Izmjena_Brisanje Then WarningMessage(LR(2169, -1)) : Exit Sub
 
@@ -307,7 +307,7 @@ Partial Public Class KalkulacijeForm
     ''' Builds a costing from orders for the focused header. It works only online.
     ''' </summary>
     Private Sub KreiranjeKalkulacijeIzNarudzbi()
-        If gOnlineOffLine <> 1 Then OpcijaNijeDostupnaUOffLine() : Exit Sub
+        If gOnlineOffLine <> OnlineOffLine.OnLine Then OpcijaNijeDostupnaUOffLine() : Exit Sub
         If Me.GVZag.FocusedRowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then Exit Sub
         If Me.GVZag.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle Then Exit Sub
         Dim Sklad As Short = 0
@@ -351,7 +351,7 @@ Partial Public Class KalkulacijeForm
     ''' choice as the order variant.
     ''' </summary>
     Private Sub KreiranjeKalkulacijeIzPomocnih()
-        If gOnlineOffLine <> 1 Then OpcijaNijeDostupnaUOffLine() : Exit Sub
+        If gOnlineOffLine <> OnlineOffLine.OnLine Then OpcijaNijeDostupnaUOffLine() : Exit Sub
         If Me.GVZag.FocusedRowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then Exit Sub
         If Me.GVZag.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle Then Exit Sub
 

@@ -240,7 +240,7 @@ Partial Public Class KalkulacijeForm
         ' Online (1), the grid is loaded on a background thread that cannot keep the process
         ' alive. Otherwise it is filtered synchronously from the offline cache. Each call replaces
         ' the reference in zavisniThread.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim xciVar As New KalkulacijeForm.PopulateGridZavTroskoviOffData With {.DataID = xData}
 
             xciVar.DataClassPomocni = New classRMZag(Me, "Zavisni", Me.Name)

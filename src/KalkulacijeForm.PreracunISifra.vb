@@ -106,7 +106,7 @@ Partial Public Class KalkulacijeForm
 
     'Populate serijske brojeve na stavci
     Private Sub PopulateSerijskeBrojeveNaStavci(ByVal ZaSifru As String)
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim rmSta As New classRMSta(Me, "SerijskiBrojevi", Name)
             rmSta.P01_RMS_ID = staid
             rmSta.P03_RMS_SIFRA = ZaSifru
@@ -359,7 +359,7 @@ Partial Public Class KalkulacijeForm
 
                     ' Choosing the second option clears the entry and cancels validation, so focus
                     ' stays on the code field.
-                    If gYesNo = 0 Then
+                    If gYesNo = ENUM_YES_NO.NO Then
                         CType(sender, TextEdit).EditValue = String.Empty
                         lbnNaziv.Text = String.Empty
                         lbnKataloski.Text = String.Empty

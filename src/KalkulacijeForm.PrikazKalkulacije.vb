@@ -54,7 +54,7 @@ Partial Public Class KalkulacijeForm
                                 ByVal SpediterPlaca As Byte)
 
         '### OFFLINE
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
 
             ' Clone copies only the schema, so the first offline cost starts an empty table with
             ' the cache's columns and key.

@@ -23,7 +23,7 @@ Partial Public Class KalkulacijeForm
             Dim vRMZID As String = ""
             vRMZID = GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colRMZ_ID).ToString()
 
-            If gOnlineOffLine = 1 Then
+            If gOnlineOffLine = OnlineOffLine.OnLine Then
                 Dim brojKontrolisanihArtikala As Decimal
                 Dim brojStavki As Integer = CType(GCSta.DataSource, DataTable).Rows.Count
                 ' The database count for this document must equal the number of item rows in the

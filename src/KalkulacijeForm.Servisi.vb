@@ -17,7 +17,7 @@ Partial Public Class KalkulacijeForm
 		Select Case iNacin
 			Case 0
 				' otvara formu za evidentiranje serijskih brojeva u odnosu na pojedini zapis na stavkama
-				If gOnlineOffLine = 1 Then
+				If gOnlineOffLine = OnlineOffLine.OnLine Then
 					modPomocneFunkcije.SetHourGlass(True)
 					' myStaID = -1 applies serial entry to the whole header; cases 6, 7 and 12
 					' pass the focused line's RMS_ID instead.
@@ -33,7 +33,7 @@ Partial Public Class KalkulacijeForm
 				Exit Sub
 			Case modConstants.Servisi.SerialeDok
 				' otvara formu za evidentiranje serijskih brojeva u odnosu na pojedini zapis na stavkama
-				If gOnlineOffLine = 1 Then
+				If gOnlineOffLine = OnlineOffLine.OnLine Then
 					modPomocneFunkcije.SetHourGlass(True)
 					Dim myFormSerDoDatum As New EvidencijaSerBrForm With {.MdiParent = Me.MdiParent, .myTIP = 0, .myStaID = -1,
 					  .myZagID = GVZag.GetFocusedRowCellValue(colRMZ_ID), .myKonto = GVZag.GetFocusedRowCellValue(colRMZ_SKLADISTE), .myDok = GVZag.GetFocusedRowCellValue(colRMZ_DOK),
@@ -44,7 +44,7 @@ Partial Public Class KalkulacijeForm
 				Exit Sub
 			Case modConstants.Servisi.Serijski
 				' otvara formu za evidentiranje serijskih brojeva u odnosu na pojedini zapis na stavkama
-				If gOnlineOffLine = 1 Then
+				If gOnlineOffLine = OnlineOffLine.OnLine Then
 					modPomocneFunkcije.SetHourGlass(True)
 					Dim myFormSerDoDatum As New EvidencijaSerBrForm With {.MdiParent = Me.MdiParent, .myTIP = 0, .myStaID = GVSta.GetFocusedRowCellValue(colRMS_ID),
 					  .myZagID = GVZag.GetFocusedRowCellValue(colRMZ_ID), .myKonto = GVZag.GetFocusedRowCellValue(colRMZ_SKLADISTE), .myDok = GVZag.GetFocusedRowCellValue(colRMZ_DOK),
@@ -55,7 +55,7 @@ Partial Public Class KalkulacijeForm
 				Exit Sub
 			Case 7
 				' otvara formu za evidentiranje serijskih brojeva od/do  u odnosu na pojedini zapis na stavkama
-				If gOnlineOffLine = 1 Then
+				If gOnlineOffLine = OnlineOffLine.OnLine Then
 					modPomocneFunkcije.SetHourGlass(True)
 					Dim myFormSerOdDo As New EvidencijaSerBrForm With {.MdiParent = Me.MdiParent, .myTIP = 1, .myStaID = GVSta.GetFocusedRowCellValue(colRMS_ID),
 					  .myZagID = GVZag.GetFocusedRowCellValue(colRMZ_ID), .myKonto = GVZag.GetFocusedRowCellValue(colRMZ_SKLADISTE), .myDok = GVZag.GetFocusedRowCellValue(colRMZ_DOK),
@@ -76,7 +76,7 @@ Partial Public Class KalkulacijeForm
 				'SPAJANJE KALKULACIJA
 				modPomocneFunkcije.ShowYesNo(LR(2842, -1) & "...", LR(2154, -1), "lorneTra EDI", False)
 				' gYesNo is 0 when the user declines, and then nothing is merged.
-				If gYesNo = 0 Then Exit Sub
+				If gYesNo = ENUM_YES_NO.NO Then Exit Sub
 
 				Odgovor = classServisiRM.Kalkulacije_SpajanjeKalkulacija(_Konto, vrstaDokumenta)
 				' A non-empty answer leaves the grid as it was; headers are reloaded only after a
@@ -89,7 +89,7 @@ Partial Public Class KalkulacijeForm
 			Case modConstants.Servisi.GenerisanjeNaimenovanja
 				'GENERIRANJE Naimenovanja Kalkulacija na temelju zaglavlja prometa
 
-				If gOnlineOffLine <> 1 Then
+				If gOnlineOffLine <> OnlineOffLine.OnLine Then
 					Exit Sub
 				Else
 					If GVZag.FocusedRowHandle = GridControl.InvalidRowHandle Or GVZag.FocusedRowHandle = GridControl.AutoFilterRowHandle Then : Exit Sub : End If
@@ -116,7 +116,7 @@ Partial Public Class KalkulacijeForm
 				Exit Sub
 			Case 12
 				' otvara formu za evidentiranje serijskih brojeva U REALNOM VREMENU
-				If gOnlineOffLine = 1 Then
+				If gOnlineOffLine = OnlineOffLine.OnLine Then
 					modPomocneFunkcije.SetHourGlass(True)
 					Dim myFormSerRealTime As New EvidencijaSerBrForm With {.MdiParent = Me.MdiParent, .myTIP = 3, .myStaID = GVSta.GetFocusedRowCellValue(colRMS_ID),
 						.myZagID = GVZag.GetFocusedRowCellValue(colRMZ_ID), .myKonto = GVZag.GetFocusedRowCellValue(colRMZ_SKLADISTE), .myDok = GVZag.GetFocusedRowCellValue(colRMZ_DOK),
@@ -129,7 +129,7 @@ Partial Public Class KalkulacijeForm
 				Exit Sub
 			Case modConstants.Servisi.GenerisanjeSkarta
 				'GENERIRANJE ŠKARTA
-				If gOnlineOffLine <> 1 Then
+				If gOnlineOffLine <> OnlineOffLine.OnLine Then
 					modPomocneFunkcije.OpcijaNijeDostupnaUOffLine()
 					Exit Sub
 				End If
@@ -162,7 +162,7 @@ Partial Public Class KalkulacijeForm
 				Exit Sub
 			Case 14
 				' otvara formu za evidentiranje serijskih brojeva za cijelu ZAGLAVLJE U REALNOM VREMENU
-				If gOnlineOffLine = 1 Then
+				If gOnlineOffLine = OnlineOffLine.OnLine Then
 					modPomocneFunkcije.SetHourGlass(True)
 					Dim myFormSerRealTime As New EvidencijaSerBrForm With {.MdiParent = Me.MdiParent, .myTIP = 3, .myStaID = -1,
 						.myZagID = GVZag.GetFocusedRowCellValue(colRMZ_ID), .myKonto = GVZag.GetFocusedRowCellValue(colRMZ_SKLADISTE), .myDok = GVZag.GetFocusedRowCellValue(colRMZ_DOK),
@@ -388,7 +388,7 @@ Partial Public Class KalkulacijeForm
 		Dim Odgovor As String = String.Empty
 		Dim br As Int32 = GVZag.FocusedRowHandle
 
-		If gOnlineOffLine <> 1 Then
+		If gOnlineOffLine <> OnlineOffLine.OnLine Then
 			Exit Sub
 		Else
 			If br < 0 Then : Exit Sub : End If

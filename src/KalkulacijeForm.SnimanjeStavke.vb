@@ -23,7 +23,7 @@ Partial Public Class KalkulacijeForm
 
         ' In online mode the line needs a header id. When none is set yet, the id of the focused
         ' header row is used.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             If zagid < 0 Then
                 zagid = GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colRMZ_ID)
                 If zagid < 0 Then
@@ -118,7 +118,7 @@ Partial Public Class KalkulacijeForm
         ' other answer saves despite the doubtful price.
         If ceVPCA.EditValue = 0 Then
             ShowYesNo("VPC = 0 !!! ", LR(1503), "lorneTra EDI", False)
-            If gYesNo = 0 Then
+            If gYesNo = ENUM_YES_NO.NO Then
                 ceVPCA.Focus()
                 Return False
             End If
@@ -126,7 +126,7 @@ Partial Public Class KalkulacijeForm
 
         If ceVPCA.EditValue < ceNCA.EditValue Then
             ShowYesNo("VPC < NC ", LR(1503), "lorneTra EDI", False)
-            If gYesNo = 0 Then
+            If gYesNo = ENUM_YES_NO.NO Then
                 ceVPCA.Focus()
                 Return False
             End If
@@ -138,7 +138,7 @@ Partial Public Class KalkulacijeForm
         If GetFirma.PracenjeFEFO = 3 Then
             If txtSifraA.Text.Length = 5 Then
                 ShowYesNo("Ovom artiklu se prate rokovi a odabrali ste šifru koja nema rok!", LR(1503), "lorneTra EDI", False)
-                If gYesNo = 0 Then
+                If gYesNo = ENUM_YES_NO.NO Then
                     txtSifraA.Focus()
                     Return False
                 End If
@@ -148,7 +148,7 @@ Partial Public Class KalkulacijeForm
         If GetFirma.PracenjeFEFO = 3 Then
             If txtDodatniTekstA.Text = "" Then
                 ShowYesNo("Ovom artiklu se prate rokovi a niste upisali LOT u polje Dodani teskt!", LR(1503), "lorneTra EDI", False)
-                If gYesNo = 0 Then
+                If gYesNo = ENUM_YES_NO.NO Then
                     txtDodatniTekstA.Focus()
                     Return False
                 End If
@@ -264,7 +264,7 @@ Partial Public Class KalkulacijeForm
             ' = 3.75.
             .F07_RMS_FV = FMDec(ceKolicinaA.EditValue * ceFCA.EditValue, 2)
         End With
-        If gOnlineOffLine = 1 Then      'Internet!!!
+        If gOnlineOffLine = OnlineOffLine.OnLine Then      'Internet!!!
             Dim SnimiDlg = New classRMSnimiStaAsync(Me, isNew, String.Empty, clSta, MyBase.Name)
             SnimiDlg.iTip = 2
             Dim PomocniDS As New DataSet("Pomocni")

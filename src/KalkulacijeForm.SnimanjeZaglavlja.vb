@@ -299,7 +299,7 @@ Partial Public Class KalkulacijeForm
         End With
         ' Online saves run on a background thread and report back through SnimiZagEnd with oldID.
         ' IsBackground keeps the thread from holding the process open when the application closes.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim td As New classRMSnimiZagAsync(Me, isNew, clZag, Name.ToLower, "", "")
             td.iTip = 2
             If iBrojStavkiZavisni > 0 Then
@@ -341,7 +341,7 @@ Partial Public Class KalkulacijeForm
             Else
                 clZag.IzmjeniDataRow(clZag, GVZag.GetDataRow(myFazRowIndex))
             End If
-            If gOnlineOffLine = 1 Then
+            If gOnlineOffLine = OnlineOffLine.OnLine Then
                 ' Contract items are loaded only online and only when a contract is chosen. Zero
                 ' means none.
                 If Not GLETenderi.EditValue Is Nothing Then

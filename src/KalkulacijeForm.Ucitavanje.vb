@@ -16,7 +16,7 @@ Partial Public Class KalkulacijeForm
 
         ' The cached RM data is merged only when gOnlineOffLine is 0; otherwise loading goes
         ' straight on to Resursi.
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             Try
                 ' Any exception from this merge is swallowed, so the form still opens when the
                 ' cached RM data cannot be merged.

@@ -515,7 +515,7 @@ Partial Public Class KalkulacijeForm
         dr_godine("Naziv") = LR(2098)
         xDTGodine.Rows.Add(dr_godine)
 
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
 
 
             Dim cg As New classRMZag

@@ -294,7 +294,7 @@ Partial Public Class KontaBudzetForm
             End If
 
             ' In offline mode no changes are allowed, whatever the user's rights.
-            If gOnlineOffLine = 0 Then
+            If gOnlineOffLine = OnlineOffLine.OffLine Then
                 btnIzmjeni.Enabled = False
                 btnBrisi.Enabled = False
                 btnNovi.Enabled = False

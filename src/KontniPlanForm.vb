@@ -124,7 +124,7 @@ Public Class KontniPlanForm
         Dim red As DataRow = GView.GetFocusedDataRow
         If red Is Nothing Then Exit Sub
         ShowYesNo(LR(2362, -1) & " " & NullToPrazno(red("K_KONTO")) & " - " & NullToPrazno(red("K_OPISKONTA")), "", LR(21, -1), False)
-        If gYesNo <> 1 Then Exit Sub
+        If gYesNo <> ENUM_YES_NO.YES Then Exit Sub
         classKonta.Brisi(NullToPrazno(red("K_KONTO")))
         PrikaziRed()
     End Sub

@@ -252,7 +252,7 @@ Public Class KontniPlanMapiranjeForm
         If chkBrisiSVE.Checked Then
             ShowYesNo("Selektirali ste brisanje komplenog kontnog plana u bazi. " & _
                       "Sve postojeće veze, ako postoje, (Moja firma, definiranje skladišta, knjiženi dokumenti itd.) je moguće da postanu neispravne.", "Da li ste siguni da želite nastaviti?", "POTVRDA", False)
-            If gYesNo = 0 Then
+            If gYesNo = ENUM_YES_NO.NO Then
                 Exit Sub
             End If
 

@@ -97,7 +97,7 @@ Public Class KursnaListaForm
         Dim red As DataRow = GView.GetFocusedDataRow
         If red Is Nothing Then Exit Sub
         ShowYesNo(LR(2362, -1) & " " & NullToPrazno(red("KL_VALUTA")) & " " & NullToPrazno(red("KL_DATUMOD")), "", LR(21, -1), False)
-        If gYesNo <> 1 Then Exit Sub
+        If gYesNo <> ENUM_YES_NO.YES Then Exit Sub
         classKursnaLista.Brisi(CInt(red("KL_ID")))
         PrikaziRed()
     End Sub

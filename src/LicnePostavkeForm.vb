@@ -104,7 +104,7 @@ Public Class LicnePostavkeForm
 
     Private Sub btnSnimi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSnimi.Click
         ' Only online mode (1) saves; otherwise a warning is shown and the dialog stays open.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim sError As String = String.Empty
 
             ' If the checkbox still agrees with the loaded value, that value is kept, so 2 and 3

@@ -115,7 +115,7 @@ Public Class MALGrupeKartica
         Dim Red As DataRow = GVGrupe.GetFocusedDataRow
         If Red Is Nothing Then Return False
         ShowYesNo(LR(2362, -1) & " " & NullToPrazno(Red("MKG_NAZIV")), "", LR(21, -1), False)
-        If gYesNo = 0 Then Return False
+        If gYesNo = ENUM_YES_NO.NO Then Return False
         If Not classEvsazaCardGrupe.BrisiGrupu(CInt(Red("MKG_ID"))) Then Return False
         PopulateGrid()
         Novi()

@@ -75,7 +75,7 @@ Public Class MALKorisniciKartica
             Return True
         End If
         ShowYesNo(LR(2362, -1) & " " & NullToPrazno(Red("Prezime")) & " " & NullToPrazno(Red("Ime")), "", LR(21, -1), False)
-        If gYesNo = 0 Then Return False
+        If gYesNo = ENUM_YES_NO.NO Then Return False
         Dim vrati As String
         Try
             Dim ws = Klijent()

@@ -46,7 +46,7 @@ Public Class MALPotrosackeKartice
     End Sub
 
     Private Sub btnPrenosBodova_Click(sender As System.Object, e As System.EventArgs) Handles btnPrenosBodova.Click
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim frm = New MALPrenosBodova
             frm.MdiParent = Me.MdiParent
             frm.Show()
@@ -56,7 +56,7 @@ Public Class MALPotrosackeKartice
     End Sub
 
     Private Sub btnUpisBodova_Click(sender As System.Object, e As System.EventArgs) Handles btnUpisBodova.Click
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             If GetUser.UserRights(gFirmaGUID).IsAdmin Then
                 Dim frm = New MALUpisBodova
                 frm.MdiParent = Me.MdiParent

@@ -53,7 +53,7 @@ Public Class MALSpecijaleAkcije
             Return True
         End If
         ShowYesNo(LR(2362, -1) & " " & NullToPrazno(Red(0)), "", LR(21, -1), False)
-        If gYesNo = 0 Then Return False
+        If gYesNo = ENUM_YES_NO.NO Then Return False
         If Not classEvsazaCardAkcije.BrisiAkciju(NullToPrazno(Red(0))) Then Return False
         PopulateGrid()
         Return True

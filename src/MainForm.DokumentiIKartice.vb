@@ -9,7 +9,7 @@ Partial Public Class MainForm
     Private Sub btnMPDefinicijaSkladista_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMPDefinicijaSkladista.ItemClick
         ' Warehouse definitions need the online connection. In offline mode the user only gets the
         ' unavailable-option notice, and the cursor is left unchanged.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             ' The wait cursor is set before the form is constructed, and this handler never resets
             ' it.
             SetHourGlass(True)
@@ -56,7 +56,7 @@ Partial Public Class MainForm
 
     'PRO
     Private Sub btnPRODefinicijaSkladista_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPRODefinicijaSkladista.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim fg As New SkladForm()
             fg.MdiParent = Me
@@ -112,7 +112,7 @@ Partial Public Class MainForm
     Private Sub btnPROPovratNaloga_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPROPovratNaloga.ItemClick
         ' Returns need the online connection. The warehouse type travels in myVS, not in a
         ' constructor argument.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim vPovratNaloga As New RMPovratNalogaForm
             vPovratNaloga.myVS = VrsteSkladista.ProizvodnoSkladiste
@@ -125,7 +125,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnMPPovratnaloga_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMPPovratnaloga.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim vPovratNaloga As New RMPovratNalogaForm
             vPovratNaloga.myVS = VrsteSkladista.MaloprodajnoSkladiste
@@ -138,7 +138,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnVPPovratNaloga_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnVPPovratNaloga.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim vPovratNaloga As New RMPovratNalogaForm
             vPovratNaloga.myVS = VrsteSkladista.VeleprodajnoSkladiste
@@ -177,7 +177,7 @@ Partial Public Class MainForm
     Private Sub btnMPPeriodInventure_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMPPeriodInventure.ItemClick
         ' Periodic counts need the online connection. Unlike the other handlers, this one sets no
         ' wait cursor.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim fPI As New InventurePeriodicneForm()
             fPI.MdiParent = Me
             fPI._vrstaSkladista = VrsteSkladista.MaloprodajnoSkladiste
@@ -202,7 +202,7 @@ Partial Public Class MainForm
     Private Sub btnVPArtikalInfo_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnVPArtikalInfo.ItemClick
         ' Item info gets no warehouse type, so the VP, MP and PRO buttons all open the same
         ' window.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim fArtInfo As New RMArtikalInfoForm
             fArtInfo.VrstaPoziva = VrstaPozivaEnum.BezOznake
@@ -214,7 +214,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnVPProdajaArtikla_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnVPProdajaArtikla.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             ' No warehouse type is passed here either, so all three sale buttons behave alike.
             Dim fProdaja As New RMProdajaArtiklaForm()
@@ -228,7 +228,7 @@ Partial Public Class MainForm
 
     ' MP
     Private Sub btnMPArtikalInfo_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMPArtikalInfo.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim fArtInfo As New RMArtikalInfoForm
             fArtInfo.VrstaPoziva = VrstaPozivaEnum.BezOznake
@@ -240,7 +240,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnMPProdajaArtikla_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMPProdajaArtikla.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim fProdaja As New RMProdajaArtiklaForm()
             fProdaja.MdiParent = Me
@@ -253,7 +253,7 @@ Partial Public Class MainForm
 
     ' PRO
     Private Sub btnPROArtikalInfo_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPROArtikalInfo.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim fArtInfo As New RMArtikalInfoForm
             fArtInfo.VrstaPoziva = VrstaPozivaEnum.BezOznake
@@ -265,7 +265,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnPROProdajaArtikla_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPROProdajaArtikla.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim fProdaja As New RMProdajaArtiklaForm()
             fProdaja.MdiParent = Me
@@ -279,7 +279,7 @@ Partial Public Class MainForm
     'PRIJENOSNICE
     'PRO
     Private Sub btnPROPrijenosnice_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPROPrijenosnice.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim fPrijenosnice As New PrijenosniceForm
             fPrijenosnice.MdiParent = Me
@@ -296,7 +296,7 @@ Partial Public Class MainForm
 
     ' MP
     Private Sub btnMPPrijenosnice_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMPPrijenosnice.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim fPrijenosnice As New PrijenosniceForm
             fPrijenosnice.MdiParent = Me
@@ -311,7 +311,7 @@ Partial Public Class MainForm
 
     ' VP
     Private Sub btnVPPrijenosnice_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnVPPrijenosnice.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim fPrijenosnice As New PrijenosniceForm
             fPrijenosnice.MdiParent = Me
@@ -360,7 +360,7 @@ Partial Public Class MainForm
     'PRO Radni nalazi
     Private Sub btnPRORadniNalozi_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPRORadniNalozi.ItemClick
         ' Production work orders need the online connection, and the form gets no warehouse type.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim vUpitna As New RadniNalogForm
             vUpitna.MdiParent = Me
@@ -372,7 +372,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnPRONormativi_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPRONormativi.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim vUpitna As New NormativiForm(0)
             vUpitna.MdiParent = Me
@@ -384,7 +384,7 @@ Partial Public Class MainForm
 
     ' VP
     Private Sub btnVPRNServisa_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnVPRNServisa.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             ' Service work orders receive no warehouse type, so the VP, MP and PRO buttons open
             ' identical windows.
@@ -399,7 +399,7 @@ Partial Public Class MainForm
 
     ' MP
     Private Sub btnMPRNServisa_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMPRNServisa.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim vUpitna As New RadniNalogServisaForm
             vUpitna.MdiParent = Me
@@ -412,7 +412,7 @@ Partial Public Class MainForm
 
     'PRO
     Private Sub btnPRORNServisa_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPRORNServisa.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim vUpitna As New RadniNalogServisaForm
             vUpitna.MdiParent = Me
@@ -427,7 +427,7 @@ Partial Public Class MainForm
     'Kartice artikala
     ' VP
     Private Sub btnVPKarticaArtikla_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnVPKarticaArtikla.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             ' The caller mode passed to the constructor picks the full card. The Simple button
             ' passes KarticaRMSimple to the same form.
@@ -443,7 +443,7 @@ Partial Public Class MainForm
 
 
     Private Sub btnVPKarticaArtiklaSimple_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnVPKarticaArtiklaSimple.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim vMPKarticaArtiklaUpit As New RMKarticaUpitnaForm(RMKarticaUpitnaForm.Pozivalac.KarticaRMSimple)
             vMPKarticaArtiklaUpit.myVS = VrsteSkladista.VeleprodajnoSkladiste
@@ -456,7 +456,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnVPKarticeArtikala_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnVPKarticeArtikala.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             ' The multi-item cards form takes no caller mode, so only the warehouse type differs
             ' between sections.
@@ -472,7 +472,7 @@ Partial Public Class MainForm
 
     ' MP
     Private Sub btnMPKarticaArtikla_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMPKarticaArtikla.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim vMPKarticaArtiklaUpit As New RMKarticaUpitnaForm(RMKarticaUpitnaForm.Pozivalac.KarticaRM)
             vMPKarticaArtiklaUpit.myVS = VrsteSkladista.MaloprodajnoSkladiste
@@ -485,7 +485,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnMPKarticaArtiklaSimple_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMPKarticaArtiklaSimple.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim vMPKarticaArtiklaUpit As New RMKarticaUpitnaForm(RMKarticaUpitnaForm.Pozivalac.KarticaRMSimple)
             vMPKarticaArtiklaUpit.myVS = VrsteSkladista.MaloprodajnoSkladiste
@@ -498,7 +498,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnMPKarticeArtikala_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMPKarticeArtikala.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim vMPKarticeArtikalaUpit As New RMKarticeUpitnaForm()
             vMPKarticeArtikalaUpit.myVS = VrsteSkladista.MaloprodajnoSkladiste
@@ -512,7 +512,7 @@ Partial Public Class MainForm
 
     ' PRO
     Private Sub btnPROKarticaArtikla_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPROKarticaArtikla.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim vMPKarticaArtiklaUpit As New RMKarticaUpitnaForm(RMKarticaUpitnaForm.Pozivalac.KarticaRM)
             vMPKarticaArtiklaUpit.myVS = VrsteSkladista.ProizvodnoSkladiste
@@ -525,7 +525,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnPROKarticaArtiklaSimple_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPROKarticaArtiklaSimple.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim vMPKarticaArtiklaUpit As New RMKarticaUpitnaForm(RMKarticaUpitnaForm.Pozivalac.KarticaRMSimple)
             vMPKarticaArtiklaUpit.myVS = VrsteSkladista.ProizvodnoSkladiste
@@ -538,7 +538,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnPROKarticeArtikala_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPROKarticeArtikala.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim vMPKarticeArtikalaUpit As New RMKarticeUpitnaForm()
             vMPKarticeArtikalaUpit.myVS = VrsteSkladista.ProizvodnoSkladiste
@@ -557,7 +557,7 @@ Partial Public Class MainForm
         ' The form variable is declared outside the check, but it is only assigned and used in the
         ' online branch.
         Dim fPromet As RMPrometArtikalaUpitna
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             fPromet = New RMPrometArtikalaUpitna()
             fPromet.myVS = VrsteSkladista.VeleprodajnoSkladiste
@@ -571,7 +571,7 @@ Partial Public Class MainForm
     ' MP
     Private Sub btnMPPrometArtikala_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMPPrometArtikala.ItemClick
         Dim fPromet As RMPrometArtikalaUpitna
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             fPromet = New RMPrometArtikalaUpitna()
             fPromet.myVS = VrsteSkladista.MaloprodajnoSkladiste
@@ -585,7 +585,7 @@ Partial Public Class MainForm
     ' PRO
     Private Sub btnPROPrometArtikala_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPROPrometArtikala.ItemClick
         Dim fPromet As RMPrometArtikalaUpitna
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             fPromet = New RMPrometArtikalaUpitna()
             fPromet.myVS = VrsteSkladista.ProizvodnoSkladiste
@@ -600,7 +600,7 @@ Partial Public Class MainForm
     ' Stanje zaliha
     ' PRO
     Private Sub btnPROLagerLista_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPROLagerLista.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim fStanjeZaliha As RMLagerUpitnaForm
             fStanjeZaliha = New RMLagerUpitnaForm()
@@ -614,7 +614,7 @@ Partial Public Class MainForm
 
     ' MP
     Private Sub btnMPLagerLista_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMPLagerLista.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim fStanjeZaliha As RMLagerUpitnaForm
             fStanjeZaliha = New RMLagerUpitnaForm()
@@ -633,7 +633,7 @@ Partial Public Class MainForm
 
     ' VP
     Private Sub btnVPLagerLista_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnVPLagerLista.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim fStanjeZaliha As RMLagerUpitnaForm
             fStanjeZaliha = New RMLagerUpitnaForm()
@@ -652,7 +652,7 @@ Partial Public Class MainForm
         ' In online mode with GL_PRO = 0 the database is treated as an archive, so the till is
         ' refused before any form is built. In offline mode this check is skipped and the till
         ' still opens.
-        If gOnlineOffLine = 1 AndAlso GL_PRO = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine AndAlso GL_PRO = 0 Then
             WarningMessage("Arhivska baza! Nije moguće kreirati nove dokumente.")
             Exit Sub
         End If

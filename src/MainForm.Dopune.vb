@@ -16,7 +16,7 @@ Partial Public Class MainForm
     Friend Shared Sub QueueSkladAkcije(ByVal Tip As Integer)
         Dim izFajla As DataTable = ReadCacheXML("tblSkladAkcije")
         If izFajla IsNot Nothing Then cacheSkladAkcije = izFajla
-        If gOnlineOffLine = 0 OrElse (Tip = 3 AndAlso izFajla IsNot Nothing) Then
+        If gOnlineOffLine = OnlineOffLine.OffLine OrElse (Tip = 3 AndAlso izFajla IsNot Nothing) Then
             cacheSkladAkcije_Constructed = True
             Exit Sub
         End If

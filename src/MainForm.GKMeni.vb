@@ -180,7 +180,7 @@ Partial Class MainForm
     Private Sub GKKupciBrzaKartica_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles GKKupciBrzaKartica.ItemClick
         ' gOnlineOffLine = 1 means online. Any other value shows the offline notice and opens
         ' nothing, and the same check guards the handlers below.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKBrzaKarticaFormA As GKBrzaKarticaForm = New GKBrzaKarticaForm
             GKBrzaKarticaFormA.MdiParent = Me
@@ -196,7 +196,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub gkKupciPromet_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles gkKupciPromet.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKUpitnaPrometFormA As GKUpitnaPromet = New GKUpitnaPromet
             GKUpitnaPrometFormA.MdiParent = Me
@@ -208,7 +208,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub gkKupciSaldoKonti_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles gkKupciSaldoKonti.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKUpitnaSaldoKontaFormA As GKUpitnaSaldoKonta = New GKUpitnaSaldoKonta
             GKUpitnaSaldoKontaFormA.MdiParent = Me
@@ -220,7 +220,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub gkKupciObracunske_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles gkKupciObracunske.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKUpitnaObrJedFormA As GKUpitnaObrJed = New GKUpitnaObrJed
             GKUpitnaObrJedFormA.MdiParent = Me
@@ -232,7 +232,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub gkKupciDospjelaPotrazivanja_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles gkKupciDospjelaPotrazivanja.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKZatvaranjeIzvFormA As GKZatvaranjeIzvForm = New GKZatvaranjeIzvForm
             GKZatvaranjeIzvFormA.myPosiljalac = 1
@@ -244,7 +244,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub gkKupciRucnoZatvaranje_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles gkKupciRucnoZatvaranje.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKZatvaranjeManualA As GKZatvaranjeManual = New GKZatvaranjeManual
             GKZatvaranjeManualA.MdiParent = Me
@@ -256,7 +256,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub gkKupciObracunKamata_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles gkKupciObracunKamata.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKKamataFormA As GKKamataForm = New GKKamataForm
             GKKamataFormA.MdiParent = Me
@@ -270,7 +270,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub gkKUpaciBilansKupaca_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles gkKUpaciBilansKupaca.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKBrutoBilans As GKBrutoBilansForm = New GKBrutoBilansForm
             ' myPosiljalac and myPodVrsta are set as a pair with the same value: 101 for the Kupci
@@ -285,7 +285,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub gkDobavljaciBilansDobavljaca_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles gkDobavljaciBilansDobavljaca.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKBrutoBilans As GKBrutoBilansForm = New GKBrutoBilansForm
             ' 102 in both fields marks the Dobavljaci balance; keep them equal as in the Kupci
@@ -299,7 +299,7 @@ Partial Class MainForm
         End If
     End Sub
     Private Sub GKDobavljaciBrzaKartica_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles GKDobavljaciBrzaKartica.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKBrzaKarticaFormA As GKBrzaKarticaForm = New GKBrzaKarticaForm
             GKBrzaKarticaFormA.MdiParent = Me
@@ -311,7 +311,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub gkDobavljaciPromet_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles gkDobavljaciPromet.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKUpitnaPrometFormA As GKUpitnaPromet = New GKUpitnaPromet
             GKUpitnaPrometFormA.MdiParent = Me
@@ -323,7 +323,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub gkDobavljaciSaldoKonti_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles gkDobavljaciSaldoKonti.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKUpitnaSaldoKontaFormA As GKUpitnaSaldoKonta = New GKUpitnaSaldoKonta
             GKUpitnaSaldoKontaFormA.MdiParent = Me
@@ -335,7 +335,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub gkDobavljaciObracunske_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles gkDobavljaciObracunske.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKUpitnaObrJedFormA As GKUpitnaObrJed = New GKUpitnaObrJed
             GKUpitnaObrJedFormA.MdiParent = Me
@@ -347,7 +347,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub gkDobavljaciDospjeleObaveze_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles gkDobavljaciDospjeleObaveze.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKZatvaranjeIzvFormA As GKZatvaranjeIzvForm = New GKZatvaranjeIzvForm
             GKZatvaranjeIzvFormA.myPosiljalac = 2
@@ -359,7 +359,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub gkDobavljaciRucnoZatvaranje_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles gkDobavljaciRucnoZatvaranje.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKZatvaranjeManualA As GKZatvaranjeManual = New GKZatvaranjeManual
             GKZatvaranjeManualA.MdiParent = Me
@@ -371,7 +371,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub gkDobavljaciObracunKamata_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles gkDobavljaciObracunKamata.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKKamataFormA As GKKamataForm = New GKKamataForm
             GKKamataFormA.MdiParent = Me
@@ -384,7 +384,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub gkOstaliObracunKamata_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles gkOstaliObracunKamata.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKKamataFormA As GKKamataForm = New GKKamataForm
             GKKamataFormA.MdiParent = Me
@@ -397,7 +397,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub GKBrzaKartica_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles GKBrzaKartica.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKBrzaKarticaFormA As GKBrzaKarticaForm = New GKBrzaKarticaForm
             GKBrzaKarticaFormA.MdiParent = Me
@@ -409,7 +409,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub GKKarticeKonta_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles GKKarticeKonta.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKUpitnaSaldoKontaFormA As GKUpitnaSaldoKonta = New GKUpitnaSaldoKonta
             GKUpitnaSaldoKontaFormA.MdiParent = Me
@@ -421,7 +421,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub GKOstaliPartneriBrzaKartica_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles GKOstaliPartneriBrzaKartica.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKBrzaKarticaFormA As GKBrzaKarticaForm = New GKBrzaKarticaForm
             GKBrzaKarticaFormA.MdiParent = Me
@@ -433,7 +433,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub gkOstaliPromet_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles gkOstaliPromet.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKUpitnaPrometFormA As GKUpitnaPromet = New GKUpitnaPromet
             GKUpitnaPrometFormA.MdiParent = Me
@@ -445,7 +445,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub gkOstaliSaldoKonti_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles gkOstaliSaldoKonti.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKUpitnaSaldoKontaFormA As GKUpitnaSaldoKonta = New GKUpitnaSaldoKonta
             GKUpitnaSaldoKontaFormA.MdiParent = Me
@@ -457,7 +457,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub gkOstaliObracunske_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles gkOstaliObracunske.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKUpitnaObrJedFormA As GKUpitnaObrJed = New GKUpitnaObrJed
             GKUpitnaObrJedFormA.MdiParent = Me
@@ -469,7 +469,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub GKKarticerazne_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles GKKarticerazne.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKKarticeRazneFormA As GKKarticeRazneForm = New GKKarticeRazneForm
             GKKarticeRazneFormA.MdiParent = Me
@@ -480,7 +480,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub GKKontaPromet_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles GKKontaPromet.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKUpitnaPrometFormA As GKUpitnaPromet = New GKUpitnaPromet
             GKUpitnaPrometFormA.MdiParent = Me
@@ -492,7 +492,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub btnGKNalozi_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnGKNalozi.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GK_SS_UpitnaNaloziA As GK_SS_UpitnaNalozi = New GK_SS_UpitnaNalozi
             GK_SS_UpitnaNaloziA.MdiParent = Me
@@ -504,7 +504,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub GKPartnerKonto_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles GKPartnerKonto.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKUpitnaSaldoKontaFormA As GKUpitnaSaldoKonta = New GKUpitnaSaldoKonta
             GKUpitnaSaldoKontaFormA.MdiParent = Me
@@ -518,7 +518,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub GKPartnerKonto2_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles GKPartnerKonto2.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKUpitnaPartnerKontoFormA As GKUpitnaPartnerKonto = New GKUpitnaPartnerKonto
             GKUpitnaPartnerKontoFormA.MdiParent = Me
@@ -530,7 +530,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub GKKupacDobavljac_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles GKKupacDobavljac.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKUpitnaSaldoKontaFormA As GKUpitnaSaldoKonta = New GKUpitnaSaldoKonta
             GKUpitnaSaldoKontaFormA.MdiParent = Me
@@ -544,7 +544,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub GKPrometNaloga_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles GKPrometNaloga.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKUpitnaPrometNalogaFormA As GKPrometNalogaUpitna = New GKPrometNalogaUpitna
             GKUpitnaPrometNalogaFormA.MdiParent = Me
@@ -556,7 +556,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub GKBlagajnaPeriod_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles GKBlagajnaPeriod.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKUpitnaBlagajnaFormA As GKUpitnaBlagajna = New GKUpitnaBlagajna
             GKUpitnaBlagajnaFormA.MdiParent = Me
@@ -568,7 +568,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub GKDospPotDok_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles GKDospPotDok.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim DospPotDokFormA As DospPotDokForm = New DospPotDokForm
             DospPotDokFormA.MdiParent = Me
@@ -579,7 +579,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub GKExcelInjector_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles GKExcelInjector.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKExcelInjectorA As GKExcelInject = New GKExcelInject
             GKExcelInjectorA.MdiParent = Me
@@ -591,7 +591,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub GKObracunskeIzvjestaj_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles GKObracunskeIzvjestaj.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKUpitnaObrJedFormA As GKUpitnaObrJed = New GKUpitnaObrJed
             GKUpitnaObrJedFormA.MdiParent = Me
@@ -604,7 +604,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub GKIzvjestajGrupeAnalizaRizika_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles GKIzvjestajGrupeAnalizaRizika.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKZatvaranjePoGrupamaFormA As GKZatvaranjePoGrupama = New GKZatvaranjePoGrupama
             GKZatvaranjePoGrupamaFormA.MdiParent = Me
@@ -615,7 +615,7 @@ Partial Class MainForm
 
     End Sub
     Private Sub GKKompencacija_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles GKKompencacija.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKKompenzacijeFormA As GKKompenzacijeForm = New GKKompenzacijeForm
             GKKompenzacijeFormA.MdiParent = Me
@@ -626,7 +626,7 @@ Partial Class MainForm
 
     End Sub
     Private Sub GKCesija_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles GKCesija.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKCesijaFormA As GKCesijaForm = New GKCesijaForm
             GKCesijaFormA.MdiParent = Me
@@ -638,7 +638,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub GKKompNalog_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles GKKompNalog.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKKompenzacijskiNalogFormA As GKKompenzacijskiNalog = New GKKompenzacijskiNalog
             GKKompenzacijskiNalogFormA.MdiParent = Me
@@ -649,7 +649,7 @@ Partial Class MainForm
 
     End Sub
     Private Sub btnGKGodisnjiObrasci_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnGKGodisnjiObrasci.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKGodisnjiObrasciFormA As GKGodisnjiObrasciForm = New GKGodisnjiObrasciForm
             GKGodisnjiObrasciFormA.MdiParent = Me
@@ -660,7 +660,7 @@ Partial Class MainForm
 
     End Sub
     Private Sub btnGKStatistika_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnGKStatistika.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKStatistikaFormA As GKStatistikaForm = New GKStatistikaForm
             GKStatistikaFormA.MdiParent = Me
@@ -672,7 +672,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub GKPovratNaloga_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles GKPovratNaloga.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             ' Uses the form's default instance instead of a new one, so repeated clicks reuse the
             ' same window. myPosiljalac is reassigned on every click.
@@ -685,7 +685,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub btnGKObrti_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnGKObrti.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim ObrtiFormA As ObrtiForm = New ObrtiForm
             ObrtiFormA.MdiParent = Me
@@ -696,7 +696,7 @@ Partial Class MainForm
 
     End Sub
     Private Sub GKKreatorIzvjestaja_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles GKKreatorIzvjestaja.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim GKKreatorIzvjestajaFormA As GKKreatorIzvjestajaForm = New GKKreatorIzvjestajaForm
             GKKreatorIzvjestajaFormA.MdiParent = Me
@@ -707,7 +707,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub GKIzvjestajPocetnoStanje_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles GKIzvjestajPocetnoStanje.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
 
             ' The year goes through CInt before becoming text, so a non-numeric gUserGodina throws
             ' here and a fractional one is rounded. The second argument is -1 here and -2 in the
@@ -725,7 +725,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub GKIzvjestajPocetnoStanjeObrJed_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles GKIzvjestajPocetnoStanjeObrJed.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
 
             ' Same report class and year as the opening-state report above, with -2 as the second
             ' argument.
@@ -740,7 +740,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub btnExportJalvaro_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnExportJalvaro.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim UpitnaDatumiForm As UpitnaDatumiForm = New UpitnaDatumiForm
             ' myPosiljalac and myPodvrsta are both 1 for this export, set before Show.
@@ -754,7 +754,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub btnExportWebLink_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnExportWebLink.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim UpitnaWebLink As UpitnaWebLink = New UpitnaWebLink
             UpitnaWebLink.MdiParent = Me
@@ -765,7 +765,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub btnExportSymerex2_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnExportSymerex2.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim Symerex As GKExportSymerex = New GKExportSymerex
             Symerex.MdiParent = Me
@@ -776,7 +776,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub btnExportBrineDor_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnExportBrineDor.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim BrineDor As GKExportBrineDor = New GKExportBrineDor
             BrineDor.MdiParent = Me

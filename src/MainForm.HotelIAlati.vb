@@ -165,7 +165,7 @@ Partial Public Class MainForm
 
     Private Sub hotPovratNaloga_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles hotPovratNaloga.ItemClick
         ' Any value other than 1 takes the offline branch.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             ' Uses the default instance of GKPovratNalogaForm instead of New, so repeated clicks
             ' show the same window while it is open. This command checks only the online state,
@@ -185,7 +185,7 @@ Partial Public Class MainForm
         End If
         ' The property check runs before the online check, so with no property chosen the offline
         ' message is never shown.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim oExtraSingle As New ExtraSingle
             oExtraSingle.MdiParent = Me
@@ -305,7 +305,7 @@ Partial Public Class MainForm
     ''' Needs only the online state; the property choice is not checked.
     ''' </summary>
     Private Sub hotStatistika_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles hotStatistika.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim hotStat As New HotelStatistikaForm
             hotStat.MdiParent = Me
@@ -319,7 +319,7 @@ Partial Public Class MainForm
     ''' Needs only the online state; the property choice is not checked.
     ''' </summary>
     Private Sub HOT_Nacionalost_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles HOT_Nacionalost.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim hotIzv As New HotelIzvjestajiForm
             hotIzv.MdiParent = Me
@@ -337,7 +337,7 @@ Partial Public Class MainForm
             SetHotelWarining()
             Exit Sub
         End If
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim hotIzv As New HotelZurnalForm
             hotIzv.MdiParent = Me
@@ -352,7 +352,7 @@ Partial Public Class MainForm
             SetHotelWarining()
             Exit Sub
         End If
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim hotFakt As New HotelFaktureForm
             hotFakt.MdiParent = Me
@@ -363,7 +363,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub hotFakture_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles hotFakture.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             ' Tests the property's warehouse ID rather than gHotel_ObjekatID, and only after the
             ' online check. NullToPrazno lets a null ID count as empty.
             If NullToPrazno(gHotel_SkladisteID) = "" Then
@@ -389,7 +389,7 @@ Partial Public Class MainForm
             SetHotelWarining()
             Exit Sub
         End If
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim oExtraSingle As New ExtraSingle
             oExtraSingle.MdiParent = Me
@@ -476,7 +476,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ALAutoFakture_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALAutoFakture.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim oTemp As New AutoFakturePregledForm
             oTemp.MdiParent = Me
@@ -488,7 +488,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ALAutoTemplate_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALAutoTemplate.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim fSchedulerForm As New FaktureSchedule
             fSchedulerForm.MdiParent = Me
@@ -513,7 +513,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ALIsporuke_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALIsporuke.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim osql As New MenadzerIsporukaForm
             osql.MdiParent = Me
@@ -524,7 +524,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ALRascjepi_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALRascjepi.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim osql As New NormativiForm(1)
             osql.MdiParent = Me
@@ -539,7 +539,7 @@ Partial Public Class MainForm
     ''' commands open UgovoriTenderiForm and differ only in myTip.
     ''' </summary>
     Private Sub ALUgovoriTenderi_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALUgovoriKupci.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim osql As New UgovoriTenderiForm
             osql.MdiParent = Me
@@ -551,7 +551,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ALUgovoriDobavljaci_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALUgovoriDobavljaci.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim osql As New UgovoriTenderiForm
             osql.MdiParent = Me
@@ -563,7 +563,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ALSQLExportM_Grid_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALSQLExportM_Grid.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim osql As New SQLForm
             osql.MdiParent = Me
@@ -574,7 +574,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ALSQLExportM_Pivot_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALSQLExportM_Pivot.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim osql As New SQLFormPivot
             osql.MdiParent = Me
@@ -585,7 +585,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ALSQLExportM_Stablo_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALSQLExportM_Stablo.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim osql As New SQLFormTreeView
             osql.MdiParent = Me
@@ -596,7 +596,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ALSQLExportM_EDI_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALSQLExportM_EDI.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim osql As New SQLFormEDI
             osql.MdiParent = Me
@@ -607,7 +607,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ALCRM_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALCRM.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim fCRM As New CRMForm
             fCRM.MdiParent = Me
@@ -618,7 +618,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ALCRMBA_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALCRMBA.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim fCRM As New CRMBAForm
             fCRM.MdiParent = Me
             fCRM.Show()
@@ -628,7 +628,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ALCRMArtikal_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALCRMArtikal.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim fCRMa As New CRMArtikalForm
             fCRMa.MdiParent = Me
             fCRMa.Show()
@@ -638,7 +638,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ALCRMPartner_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALCRMPartner.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim fCRMp As New CRMPartnerForm
             fCRMp.MdiParent = Me
             fCRMp.Show()
@@ -648,7 +648,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ALCRMZurnal_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALCRMZurnal.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim fZ As New CRMVrstaDokumentaForm
             fZ.MdiParent = Me
             fZ.Show()
@@ -658,7 +658,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ALCRMMapa_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALCRMMapa.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim fm As New CRMMapa
             fm.MdiParent = Me
             fm.Show()
@@ -668,7 +668,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ALCRMRute_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALCRMRute.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim fr As New CRMRuteForm
             fr.MdiParent = Me
             fr.Show()
@@ -678,7 +678,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ALCRMVitrine_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALCRMVitrine.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim fv As New CRMVitrineForm
             fv.MdiParent = Me
             fv.Show()
@@ -688,7 +688,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnALKnjigaRokova_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnALKnjigaRokova.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             ' A PracenjeFEFO setting of 3 opens KnjigaRokovaFEFO3; every other value opens the
             ' standard KnjigaRokovaForm.
             If GetFirma.PracenjeFEFO = 3 Then
@@ -708,7 +708,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ALOtplatniPlanovi_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALOtplatniPlanovi.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim oOtplatniPlanoviF As New ALOtplatniPlanoviForm
             oOtplatniPlanoviF.MdiParent = Me
@@ -719,7 +719,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ALLyoness_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALLyoness.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim oLyonessForm As New LyonessManagementForm
             oLyonessForm.MdiParent = Me
@@ -730,7 +730,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ALEvsazaKorisnici_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALEvsazaKorisnici.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim oKorisniciF As New MALKorisniciKartica
             oKorisniciF.MdiParent = Me
@@ -741,7 +741,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ALEvsazaCard_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ALEvsazaCard.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim oKorisniciF As New MALPotrosackeKartice
             oKorisniciF.MdiParent = Me

@@ -15,7 +15,7 @@ Partial Public Class MainForm
     ''' hourglass is set before the form is built, so it covers the form's own loading.
     ''' </summary>
     Private Sub btnMPUlaziPoDobavljacima_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMPUlaziPoDobavljacima.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
 
             modPomocneFunkcije.SetHourGlass(True)
 
@@ -33,7 +33,7 @@ Partial Public Class MainForm
         End If
     End Sub
     Private Sub btnMPProdajaPoKupcima_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMPProdajaPoKupcima.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             modPomocneFunkcije.SetHourGlass(True)
 
             Dim Frm = New RMProdajaNabavkaUpitnaForm With {
@@ -48,7 +48,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnPROUlaziPoDobavljacima_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPROUlaziPoDobavljacima.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             modPomocneFunkcije.SetHourGlass(True)
 
 
@@ -63,7 +63,7 @@ Partial Public Class MainForm
         End If
     End Sub
     Private Sub btnPROProdajaPoKupcima_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPROProdajaPoKupcima.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             modPomocneFunkcije.SetHourGlass(True)
 
 
@@ -79,7 +79,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnVPRealizacija_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnVPRealizacija.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim Frm = New RMRealizacijaUpitna With {
                 .myVS = VrsteSkladista.VeleprodajnoSkladiste,
                 .MdiParent = Me
@@ -90,7 +90,7 @@ Partial Public Class MainForm
         End If
     End Sub
     Private Sub btnMPRealizacija_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMPRealizacija.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim Frm = New RMRealizacijaUpitna With {
                 .myVS = VrsteSkladista.MaloprodajnoSkladiste,
                 .MdiParent = Me
@@ -101,7 +101,7 @@ Partial Public Class MainForm
         End If
     End Sub
     Private Sub btnPRORealizacija_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPRORealizacija.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim Frm = New RMRealizacijaUpitna With {
                 .myVS = VrsteSkladista.ProizvodnoSkladiste,
                 .MdiParent = Me
@@ -113,7 +113,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnVPStareZalihe_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnVPStareZalihe.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim Frm = New RMStareZaliheUpitnaForm With {
                 .myVS = VrsteSkladista.VeleprodajnoSkladiste,
                 .MdiParent = Me
@@ -126,7 +126,7 @@ Partial Public Class MainForm
     Private Sub btnVPFZO_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnVPFZO.ItemClick
         ' The FZO form gets no warehouse type, so the wholesale, retail and production buttons all
         ' open it the same way.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim Frm = New UpitnaFZOForm With {
                 .MdiParent = Me
                 }
@@ -136,7 +136,7 @@ Partial Public Class MainForm
         End If
     End Sub
     Private Sub btnMPFZO_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMPFZO.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim Frm = New UpitnaFZOForm With {
                 .MdiParent = Me
                 }
@@ -146,7 +146,7 @@ Partial Public Class MainForm
         End If
     End Sub
     Private Sub btnPROFZO_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPROFZO.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim Frm = New UpitnaFZOForm With {
                 .MdiParent = Me
                 }
@@ -157,7 +157,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnMPStareZalihe_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMPStareZalihe.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim Frm = New RMStareZaliheUpitnaForm With {
                 .myVS = VrsteSkladista.MaloprodajnoSkladiste,
                 .MdiParent = Me
@@ -168,7 +168,7 @@ Partial Public Class MainForm
         End If
     End Sub
     Private Sub btnPROStareZalihe_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPROStareZalihe.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim Frm = New RMStareZaliheUpitnaForm With {
                 .myVS = VrsteSkladista.ProizvodnoSkladiste,
                 .MdiParent = Me
@@ -180,7 +180,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnVPPomDok_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnVPPomDok.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim Frm = New PomocniDokumentiForm With {
                 .vrstaSkladista = VrsteSkladista.VeleprodajnoSkladiste,
                 .MdiParent = Me
@@ -191,7 +191,7 @@ Partial Public Class MainForm
         End If
     End Sub
     Private Sub btnMPPomDok_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMPPomDok.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim Frm = New PomocniDokumentiForm With {
                 .vrstaSkladista = VrsteSkladista.MaloprodajnoSkladiste,
                 .MdiParent = Me
@@ -202,7 +202,7 @@ Partial Public Class MainForm
         End If
     End Sub
     Private Sub btnPROPomDok_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPROPomDok.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim Frm = New PomocniDokumentiForm With {
                 .vrstaSkladista = VrsteSkladista.ProizvodnoSkladiste,
                 .MdiParent = Me
@@ -214,7 +214,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnMPPrometSmjene_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMPPrometSmjene.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim Frm = New PrometSmjeneUpitna With {
                 .myVS = VrsteSkladista.MaloprodajnoSkladiste,
                 .MdiParent = Me
@@ -225,7 +225,7 @@ Partial Public Class MainForm
         End If
     End Sub
     Private Sub btnMPPivotNacinPlacanja_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMPPivotNacinPlacanja.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim Frm = New RMUpitnaPivotSmjene With {
                 .myVS = VrsteSkladista.MaloprodajnoSkladiste,
                 .MdiParent = Me
@@ -236,7 +236,7 @@ Partial Public Class MainForm
         End If
     End Sub
     Private Sub btnVPPivotNacinPlacanja_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnVPPivotNacinPlacanja.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim Frm = New RMUpitnaPivotSmjene With {
                 .myVS = VrsteSkladista.VeleprodajnoSkladiste,
                 .MdiParent = Me
@@ -247,7 +247,7 @@ Partial Public Class MainForm
         End If
     End Sub
     Private Sub btnPROPivotNacinPlacanja_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPROPivotNacinPlacanja.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim Frm = New RMUpitnaPivotSmjene With {
                 .myVS = VrsteSkladista.ProizvodnoSkladiste,
                 .MdiParent = Me
@@ -259,7 +259,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnVPIKULObrazac_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnVPIKULObrazac.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim Frm = New RMUpitna3PoljaForm With {
                 .myVS = VrsteSkladista.VeleprodajnoSkladiste,
                 .MdiParent = Me
@@ -270,7 +270,7 @@ Partial Public Class MainForm
         End If
     End Sub
     Private Sub btnMPObrazacIKUL_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMPObrazacIKUL.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim Frm = New RMUpitna3PoljaForm With {
                 .myVS = VrsteSkladista.MaloprodajnoSkladiste,
                 .MdiParent = Me
@@ -282,7 +282,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnMPKarticeRobe_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMPKarticeRobe.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim Frm = New RMKarticeRobeUpitna With {
                 .MdiParent = Me,
                 .myVS = VrsteSkladista.MaloprodajnoSkladiste
@@ -293,7 +293,7 @@ Partial Public Class MainForm
         End If
     End Sub
     Private Sub btnVPKarticeRobe_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnVPKarticeRobe.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim Frm = New RMKarticeRobeUpitna With {
                 .MdiParent = Me,
                 .myVS = VrsteSkladista.VeleprodajnoSkladiste
@@ -304,7 +304,7 @@ Partial Public Class MainForm
         End If
     End Sub
     Private Sub btnPROKarticeRobe_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPROKarticeRobe.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim Frm = New RMKarticeRobeUpitna With {
                 .MdiParent = Me,
                 .myVS = VrsteSkladista.ProizvodnoSkladiste
@@ -316,7 +316,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnVPKalo_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnVPKalo.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim Frm = New RMKaloUpitna With {
                 .MdiParent = Me,
                 .myVS = VrsteSkladista.VeleprodajnoSkladiste
@@ -327,7 +327,7 @@ Partial Public Class MainForm
         End If
     End Sub
     Private Sub btnMPKalo_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMPKalo.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim Frm = New RMKaloUpitna With {
                 .MdiParent = Me,
                 .myVS = VrsteSkladista.MaloprodajnoSkladiste
@@ -338,7 +338,7 @@ Partial Public Class MainForm
         End If
     End Sub
     Private Sub btnPROKalo_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPROKalo.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim Frm = New RMKaloUpitna With {
                 .MdiParent = Me,
                 .myVS = VrsteSkladista.ProizvodnoSkladiste
@@ -350,7 +350,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnVPRok_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnVPRok.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             ' RMRokUpitna takes a VrsteSkladistaID value, not the VrsteSkladista value most other
             ' forms here use. Keep the enum that matches the form's myVS type when adding cases.
             Dim Frm = New RMRokUpitna With {
@@ -363,7 +363,7 @@ Partial Public Class MainForm
         End If
     End Sub
     Private Sub btnMPRok_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMPRok.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim Frm = New RMRokUpitna With {
                 .MdiParent = Me,
                 .myVS = VrsteSkladistaID.Maloprodajno
@@ -374,7 +374,7 @@ Partial Public Class MainForm
         End If
     End Sub
     Private Sub btnPRORok_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPRORok.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim Frm = New RMRokUpitna With {
                 .MdiParent = Me,
                 .myVS = VrsteSkladistaID.Proizvodno
@@ -386,7 +386,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnVPArtikliPoProizvodjacu_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnVPArtikliPoProizvodjacu.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim Frm = New ArtikliPoProizvodjacu With {
                 .MdiParent = Me,
                 .myVS = VrsteSkladista.VeleprodajnoSkladiste
@@ -397,7 +397,7 @@ Partial Public Class MainForm
         End If
     End Sub
     Private Sub btnMPArtikliPoProizvodjacu_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMPArtikliPoProizvodjacu.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim Frm = New ArtikliPoProizvodjacu With {
                 .MdiParent = Me,
                 .myVS = VrsteSkladista.MaloprodajnoSkladiste
@@ -408,7 +408,7 @@ Partial Public Class MainForm
         End If
     End Sub
     Private Sub btnPROArtikliPoProizvodjacu_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPROArtikliPoProizvodjacu.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim Frm = New ArtikliPoProizvodjacu With {
                 .MdiParent = Me,
                 .myVS = VrsteSkladista.ProizvodnoSkladiste
@@ -420,7 +420,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnVPPopusti_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnVPPopusti.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             ' PopustiForm also takes VrsteSkladistaID values, like the expiry report, not
             ' VrsteSkladista.
             Dim Frm = New PopustiForm With {
@@ -433,7 +433,7 @@ Partial Public Class MainForm
         End If
     End Sub
     Private Sub btnMPPopusti_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMPPopusti.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim Frm = New PopustiForm With {
                 .MdiParent = Me,
                 .myVS = VrsteSkladistaID.Maloprodajno
@@ -444,7 +444,7 @@ Partial Public Class MainForm
         End If
     End Sub
     Private Sub btnPROPopusti_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPROPopusti.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim Frm = New PopustiForm With {
                 .MdiParent = Me,
                 .myVS = VrsteSkladistaID.Proizvodno
@@ -456,7 +456,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnVPTopArtikli_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnVPTopArtikli.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             ' All three top-articles buttons pass the same myPosiljalac value; only myVS changes
             ' between them.
             Dim Frm = New RMUpitnaTopArtikli With {
@@ -471,7 +471,7 @@ Partial Public Class MainForm
         End If
     End Sub
     Private Sub btnMPTopArtikli_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMPTopArtikli.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim Frm = New RMUpitnaTopArtikli With {
                 .MdiParent = Me,
                 .myPosiljalac = 1007,
@@ -484,7 +484,7 @@ Partial Public Class MainForm
         End If
     End Sub
     Private Sub btnPROTopArtikli_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPROTopArtikli.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim Frm = New RMUpitnaTopArtikli With {
                 .MdiParent = Me,
                 .myPosiljalac = 1007,
@@ -498,7 +498,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnPROInventuraStanje_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPROInventuraStanje.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             ' myVS is given here as a plain number, not as an enum member like the other handlers
             ' use.
             Dim Frm = New InventuraStanjeUpitna With {
@@ -513,7 +513,7 @@ Partial Public Class MainForm
 
 #Region "Reversi"
     Private Sub btnVPReversi_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnVPReversi.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             modPomocneFunkcije.SetHourGlass(True)
             ' ReversiForm receives the warehouse type through _vrstaSkladista, not myVS, unlike
             ' most forms in this file.
@@ -527,7 +527,7 @@ Partial Public Class MainForm
         End If
     End Sub
     Private Sub btnMPReversi_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMPReversi.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             modPomocneFunkcije.SetHourGlass(True)
             Dim Frm = New ReversiForm With {
                 .MdiParent = Me,
@@ -539,7 +539,7 @@ Partial Public Class MainForm
         End If
     End Sub
     Private Sub btnPROReversi_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPROReversi.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             modPomocneFunkcije.SetHourGlass(True)
             Dim Frm = New ReversiForm With {
                 .MdiParent = Me,

@@ -120,9 +120,9 @@ Partial Public Class MainForm
         ' Three cases: server online but client offline offers to go online. Both online offers a
         ' forced offline switch. After a forced offline switch, going back online restarts the
         ' status checks.
-        If gOnlineOffLine = 1 And gOnlineOfflineClient = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine And gOnlineOfflineClient = 0 Then
             ShowYesNo(LR(2741, -1), LR(2743, -1), "lorneTra EDI", False)
-            If gYesNo = 1 Then
+            If gYesNo = ENUM_YES_NO.YES Then
                 RefreshTestServiceStart()
                 gX = 0
                 gY = 0
@@ -130,15 +130,15 @@ Partial Public Class MainForm
                 btnOnLineOffLine.Caption = "Server Online | Client Online"
                 btnOnLineOffLine.Glyph = My.Resources.Server_Zeleno16
             End If
-        ElseIf gOnlineOffLine = 1 AndAlso gOnlineOfflineClient = 1 Then
+        ElseIf gOnlineOffLine = OnlineOffLine.OnLine AndAlso gOnlineOfflineClient = 1 Then
             ShowYesNo(LR(2742, -1), "", "lorneTra EDI", False)
-            If gYesNo = 1 Then
+            If gYesNo = ENUM_YES_NO.YES Then
                 ' The flag is set before the status is reset, so the next change from 0 to online
                 ' takes the branch at 81. There it clears the flag instead of running the cloud
                 ' version check.
                 bNasilnoOffLine = True
                 cOnLineOffLine.ZaustaviTajmer()
-                gOnlineOffLine = 0
+                gOnlineOffLine = OnlineOffLine.OffLine
                 gOnlineOfflineClient = 0
                 ' Setting the last known status to 0 makes the next online status count as a
                 ' change, so the callback runs the reconnect branch.
@@ -165,10 +165,10 @@ Partial Public Class MainForm
                 End Try
 
             End If
-        ElseIf bNasilnoOffLine = True AndAlso gOnlineOffLine = 0 AndAlso gOnlineOfflineClient = 0 Then
+        ElseIf bNasilnoOffLine = True AndAlso gOnlineOffLine = OnlineOffLine.OffLine AndAlso gOnlineOfflineClient = 0 Then
             ShowYesNo(LR(2741, -1), LR(2743, -1), "lorneTra EDI", False)
-            If gYesNo = 1 Then
-                gOnlineOffLine = 1
+            If gYesNo = ENUM_YES_NO.YES Then
+                gOnlineOffLine = OnlineOffLine.OnLine
                 gOnlineOfflineClient = 1
                 RefreshTestServiceStart()
                 InicijalizacijaOnLineOffLine()
@@ -208,11 +208,11 @@ Partial Public Class MainForm
     Sub RefreshTestServiceEnd(ByVal MyMessage As String)
         If (MyMessage = "") Then
             gOnlineOfflineClient = 0
-            gOnlineOffLine = 0
+            gOnlineOffLine = OnlineOffLine.OffLine
         Else
             Razmjena_Podataka()
             gOnlineOfflineClient = 1
-            gOnlineOffLine = 1
+            gOnlineOffLine = OnlineOffLine.OnLine
         End If
 
         Threading.ThreadPool.QueueUserWorkItem(Sub()

@@ -158,7 +158,7 @@ Partial Public Class MainForm
         BackGroundSlika()
         DefinicijaPravaPoMenijima()
         DefinicijaPravaPoFunkciji()
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             DefinicijaPravaPoLicenci()
         Else
             DefinicijaPravaUOffLineNacinu()
@@ -169,7 +169,7 @@ Partial Public Class MainForm
         System.Threading.Thread.Sleep(100)
         ' Online, a result of 1 shows the list of logged-in users and checks again. If it is still
         ' 1, or the logging service returns -1, the program ends. Other values continue.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim MogucLog As Integer
             MogucLog = MoguLiDodatiRekord()
             If MogucLog = 1 Then
@@ -276,7 +276,7 @@ Partial Public Class MainForm
     ''' company.
     ''' </summary>
     Private Sub OsnovniMojaFirma_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles OsnovniMojaFirma.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             If GetUser.UserRights(gFirmaGUID).Sistemski = 0 Then
                 WarningMessage(LR(2719, -1))
                 Exit Sub
@@ -290,7 +290,7 @@ Partial Public Class MainForm
         End If
     End Sub
     Private Sub OsnovniLicnePostavke_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles OsnovniLicnePostavke.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim f As New LicnePostavkeForm
             ' The settings form calls back here so a skin change takes effect in the main window.
             f.SetSkinCallback = New SetNapomeneDelegat(AddressOf LicnePostavkePromjenaSkinaBack)
@@ -317,7 +317,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub OsnovniAdminManager_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles OsnovniAdminManager.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim f As New AdminManagerForm
             f.MdiParent = Me
@@ -330,7 +330,7 @@ Partial Public Class MainForm
     ''' The event log has the same online and system-right rules as company data.
     ''' </summary>
     Private Sub OsnovniLog_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles OsnovniLog.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             If GetUser.UserRights(gFirmaGUID).Sistemski = 0 Then
                 WarningMessage(LR(2719, -1))
                 Exit Sub
@@ -344,7 +344,7 @@ Partial Public Class MainForm
         End If
     End Sub
     Private Sub OsnovniBackUp_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles OsnovniBackUp.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim f As New BackUpForm
             f.MdiParent = Me
@@ -591,7 +591,7 @@ Partial Public Class MainForm
                 End If
             Else
                 ' Offline, nothing is downloaded and the built-in image is used.
-                If gOnlineOffLine = 1 Then
+                If gOnlineOffLine = OnlineOffLine.OnLine Then
                     slika = DownloadDocument("Firma/bg.png")
                     If Not slika Is Nothing Then
                         Dim fs As System.IO.FileStream = System.IO.File.Create(dokumentiPath & gFirmaGUID & ".png")
@@ -607,7 +607,7 @@ Partial Public Class MainForm
                 End If
             End If
         Catch ex As System.IO.FileNotFoundException
-            If gOnlineOffLine = 1 Then
+            If gOnlineOffLine = OnlineOffLine.OnLine Then
                 slika = DownloadDocument("Firma/bg.png")
                 If slika Is Nothing Then
                     Try
@@ -621,7 +621,7 @@ Partial Public Class MainForm
                 Me.BackgroundImage = My.Resources.LineWin2561
             End If
         Catch ex As Exception
-            If gOnlineOffLine = 1 Then
+            If gOnlineOffLine = OnlineOffLine.OnLine Then
                 slika = DownloadDocument("Firma/bg.png")
                 If Not slika Is Nothing Then
                     Dim fs As System.IO.FileStream = System.IO.File.Create(dokumentiPath & gFirmaGUID & ".png")
@@ -647,7 +647,7 @@ Partial Public Class MainForm
 
         Dim slika() As Byte
 
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             slika = DownloadDocument("Firma/bg.png")
             ' When the download returns Nothing, the existing cache and background are left
             ' unchanged.

@@ -12,7 +12,7 @@ Partial Public Class MainForm
         ' Every handler in this file starts with the same check. Only a value of exactly 1 counts
         ' as online. Any other value, including 0, shows the offline notice and opens nothing, so
         ' keep this check ahead of any form creation.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             ' Each click builds a new form instance, so clicking the button again opens a second
             ' independent window rather than bringing the first one forward.
             Dim VPTKU As New RMTrgKnjigeUpitnaForm
@@ -36,7 +36,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnVPTKV_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnVPTKV.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim formVPTKV As New RMTrgKnjigeUpitnaForm
             formVPTKV.myVS = VrsteSkladista.VeleprodajnoSkladiste
             ' Same form and store as the wholesale button above; only myPozivalac differs, 1
@@ -51,7 +51,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnMPTKM_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnMPTKM.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim MPTK As New RMTrgKnjigeUpitnaForm
             MPTK.myVS = VrsteSkladista.MaloprodajnoSkladiste
             MPTK.myPozivalac = 2
@@ -64,7 +64,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnMPTKK_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnMPTKK.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim MPTK As New RMTrgKnjigeUpitnaForm
             MPTK.myVS = VrsteSkladista.MaloprodajnoSkladiste
             ' Retail has two further trade-book views, 21 here and 22 in the next handler, that
@@ -79,7 +79,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnMPTKKU_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnMPTKKU.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim MPTK As New RMTrgKnjigeUpitnaForm
             MPTK.myVS = VrsteSkladista.MaloprodajnoSkladiste
             MPTK.myPozivalac = 22
@@ -92,7 +92,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnMPTKU_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnMPTKU.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim MPTK As New RMTrgKnjigeUpitnaForm
             MPTK.myVS = VrsteSkladista.MaloprodajnoSkladiste
             MPTK.myPozivalac = 3
@@ -105,7 +105,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnPROTKV_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnPROTKV.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim PROTK As New RMTrgKnjigeUpitnaForm
             PROTK.myVS = VrsteSkladista.ProizvodnoSkladiste
             PROTK.myPozivalac = 1
@@ -118,7 +118,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnPROTKU_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnPROTKU.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim PROTK As New RMTrgKnjigeUpitnaForm
             PROTK.myVS = VrsteSkladista.ProizvodnoSkladiste
             PROTK.myPozivalac = 3
@@ -131,7 +131,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnPROStatistika_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnPROStatistika.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             ' The licence decides which screen opens. With it, the shared statistics screen opens
             ' and is given no store, so all three statistics buttons open the same screen. Without
             ' it, the goods-card pivot opens instead, limited to the store set below.
@@ -154,7 +154,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnMPStatistika_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnMPStatistika.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             If ImaLicencuSTATPrivate() Then
                 Dim STAT As New StatistikaRMForm
                 STAT.MdiParent = Me
@@ -173,7 +173,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnVPStatistika_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnVPStatistika.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             If ImaLicencuSTATPrivate() Then
                 Dim STAT As New StatistikaRMForm
                 STAT.MdiParent = Me
@@ -192,7 +192,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnPRONaloziKnjizenja_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnPRONaloziKnjizenja.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             ' The hourglass is switched on before the form is built, because creating and loading
             ' a query form can take a while. This handler only turns it on and nothing here turns
             ' it off. Handlers that skip this call (trade books, statistics, payment methods,
@@ -211,7 +211,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnMPNaloziKnjizenja_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnMPNaloziKnjizenja.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim formMPNALOZI As New RMUpitnaNaloziForm
             formMPNALOZI.MdiParent = Me
@@ -224,7 +224,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnVPNaloziKnjizenja_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnVPNaloziKnjizenja.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim formVPNALOZI As New RMUpitnaNaloziForm
             formVPNALOZI.MdiParent = Me
@@ -237,7 +237,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnPROPrometFaktura_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnPROPrometFaktura.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim formPRMFakture As New PrometFakturaUpitnaForm
             ' One query form serves invoices, pro-formas and calculations for all three stores.
@@ -255,7 +255,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnMPPrometFaktura_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnMPPrometFaktura.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim formMPRMFakture As New PrometFakturaUpitnaForm
             formMPRMFakture.myPosiljalac = VrsteDokumenata.MaloprodajneFakture
@@ -269,7 +269,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnVPPrometFaktura_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnVPPrometFaktura.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim formVPRMFakture As New PrometFakturaUpitnaForm
             formVPRMFakture.myPosiljalac = VrsteDokumenata.VeleprodajneFakture
@@ -283,7 +283,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnVPPrometPredracuna_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnVPPrometPredracuna.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim formVPRMPREDRACUNI As New PrometFakturaUpitnaForm
             formVPRMPREDRACUNI.myPosiljalac = VrsteDokumenata.VeleprodajniPredracuni
@@ -297,7 +297,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnMPPrometPredracuna_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnMPPrometPredracuna.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim formMPRMPREDRACUNI As New PrometFakturaUpitnaForm
             formMPRMPREDRACUNI.myPosiljalac = VrsteDokumenata.MaloprodajniPredracuni
@@ -311,7 +311,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnPROPrometPredracuna_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnPROPrometPredracuna.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim formPRORMPREDRACUNI As New PrometFakturaUpitnaForm
             formPRORMPREDRACUNI.myPosiljalac = VrsteDokumenata.ProizvodniPredracuni
@@ -325,7 +325,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnPROMinMax_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnPROMinMax.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             ' The mode goes into the constructor, while the store is set afterwards, so the mode
             ' is fixed once the form exists. The same form serves stock limits here and material
@@ -341,7 +341,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnMPMinMax_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnMPMinMax.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim formMPMINMAX As New RMKarticaUpitnaForm(RMKarticaUpitnaForm.Pozivalac.MinimumMaximum)
             formMPMINMAX.myVS = VrsteSkladista.MaloprodajnoSkladiste
@@ -354,7 +354,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnVPMinMax_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnVPMinMax.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim formVPMINMAX As New RMKarticaUpitnaForm(RMKarticaUpitnaForm.Pozivalac.MinimumMaximum)
             formVPMINMAX.myVS = VrsteSkladista.VeleprodajnoSkladiste
@@ -367,7 +367,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnPROPrometKalkulacija_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnPROPrometKalkulacija.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim formPROPrometKalk As New PrometFakturaUpitnaForm
             formPROPrometKalk.myPosiljalac = VrsteDokumenata.ProizvodneKalkulacije
@@ -381,7 +381,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnMPPrometKalkulacija_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnMPPrometKalkulacija.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim formMPPrometKalk As New PrometFakturaUpitnaForm
             formMPPrometKalk.myPosiljalac = VrsteDokumenata.MaloprodajneKalkulacije
@@ -395,7 +395,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnVPPrometKalkulacija_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnVPPrometKalkulacija.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim formVPPrometKalk As New PrometFakturaUpitnaForm
             formVPPrometKalk.myPosiljalac = VrsteDokumenata.VeleprodajneKalkulacije
@@ -409,7 +409,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnPROStanjeMaterijala_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnPROStanjeMaterijala.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim formPROStanjeMat As New RMKarticaUpitnaForm(RMKarticaUpitnaForm.Pozivalac.StanjeMaterijala)
             formPROStanjeMat.myVS = VrsteSkladista.ProizvodnoSkladiste
@@ -421,7 +421,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnPROUtroseniMaterijal_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnPROUtroseniMaterijal.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim frmUtroseniMaterijalPRO As New UtroseniMaterijalPRO()
             frmUtroseniMaterijalPRO.MdiParent = Me
@@ -433,7 +433,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnVPNarudzbeKupaca_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnVPNarudzbeKupaca.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim FormVPNKUPCA As New RMNarudzbeKupacaForm
             ' Customer orders pass both the store and the document kind. Retail passes
@@ -450,7 +450,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnVPNaruzbeDobavljaca_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnVPNaruzbeDobavljaca.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim FormVPNDOBAV As New NarudzbeDobavForm
             ' Supplier orders use NarudzbePremaDobavljacima for every store, so only
@@ -466,7 +466,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnMPNarudzbeKupaca_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnMPNarudzbeKupaca.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim FormMPNKUPCA As New RMNarudzbeKupacaForm
             FormMPNKUPCA._vrstaSkladista = VrsteSkladista.MaloprodajnoSkladiste
@@ -480,7 +480,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnMPNaruzbeDobavljaca_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnMPNaruzbeDobavljaca.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim FormMPNDOBAV As New NarudzbeDobavForm
             FormMPNDOBAV._vrstaDokumenta = VrsteDokumenata.NarudzbePremaDobavljacima
@@ -494,7 +494,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnPRONarudzbeKupaca_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnPRONarudzbeKupaca.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim FormPRONKUPCA As New RMNarudzbeKupacaForm
             FormPRONKUPCA._vrstaSkladista = VrsteSkladista.ProizvodnoSkladiste
@@ -508,7 +508,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnPRONarudzbeDobavljaca_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnPRONarudzbeDobavljaca.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim FormPRONDOBAV As New NarudzbeDobavForm
             FormPRONDOBAV._vrstaDokumenta = VrsteDokumenata.NarudzbePremaDobavljacima
@@ -522,7 +522,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnPRONarucenoIsporuceno_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnPRONarucenoIsporuceno.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim FormNARUCISPO As New RMNarucIsporucUpitnaForm
             ' The ordered-versus-delivered form takes only the store; the three buttons differ in
@@ -537,7 +537,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnPROUgovori_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnPROUgovori.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim FormUltraUpitna As New RMUpitnaUgovoriZENDELOR
             FormUltraUpitna.myVS = VrsteSkladista.ProizvodnoSkladiste
@@ -550,7 +550,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnPROUgovoriKonta_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnPROUgovoriKonta.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim FormUltraUpitna As New RMUpitnaUgovoriZENDELOR
             FormUltraUpitna.myVS = VrsteSkladista.ProizvodnoSkladiste
@@ -566,7 +566,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnMPNarucenoIsporuceno_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnMPNarucenoIsporuceno.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim FormNARUCISPO As New RMNarucIsporucUpitnaForm
             FormNARUCISPO.myVS = VrsteSkladista.MaloprodajnoSkladiste
@@ -579,7 +579,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnMPUgovori_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnMPUgovori.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim FormUltraUpitna As New RMUpitnaUgovoriZENDELOR
             FormUltraUpitna.myVS = VrsteSkladista.MaloprodajnoSkladiste
@@ -592,7 +592,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnMPUgovoriKonta_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnMPUgovoriKonta.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim FormUltraUpitna As New RMUpitnaUgovoriZENDELOR
             FormUltraUpitna.myVS = VrsteSkladista.MaloprodajnoSkladiste
@@ -606,7 +606,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnVPNarucenoIsporuceno_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnVPNarucenoIsporuceno.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim FormNARUCISPO As New RMNarucIsporucUpitnaForm
             FormNARUCISPO.myVS = VrsteSkladista.VeleprodajnoSkladiste
@@ -619,7 +619,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnVPUgovori_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnVPUgovori.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim FormUltraUpitna As New RMUpitnaUgovoriZENDELOR
             FormUltraUpitna.myVS = VrsteSkladista.VeleprodajnoSkladiste
@@ -632,7 +632,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnVPUgovoriKonta_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnVPUgovoriKonta.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim FormUltraUpitna As New RMUpitnaUgovoriZENDELOR
             FormUltraUpitna.myVS = VrsteSkladista.VeleprodajnoSkladiste
@@ -646,7 +646,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnVPZbirneFakture_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnVPZbirneFakture.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             ' Summary invoices take only the store, so the three summary-invoice buttons differ
             ' only in myVS.
@@ -661,7 +661,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnMPZbirneFakture_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnMPZbirneFakture.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim FormZBFAK As New RMZbirneFaktureUpitnaForm
             FormZBFAK.myVS = VrsteSkladista.MaloprodajnoSkladiste
@@ -674,7 +674,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnPROZbirneFakture_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnPROZbirneFakture.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim FormZBFAK As New RMZbirneFaktureUpitnaForm
             FormZBFAK.myVS = VrsteSkladista.ProizvodnoSkladiste
@@ -687,7 +687,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnPROFaktNacinPlacanja_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnPROFaktNacinPlacanja.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             ' Payment methods per invoice take only the store and open without the hourglass,
             ' unlike most query screens here.
             Dim formPROFAKTNAC As New RMFaktureNacinPlacanjaUpitna
@@ -701,7 +701,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnMPFaktNacinPlacanja_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnMPFaktNacinPlacanja.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim formPROFAKTNAC As New RMFaktureNacinPlacanjaUpitna
             formPROFAKTNAC.myVS = VrsteSkladista.MaloprodajnoSkladiste
             formPROFAKTNAC.MdiParent = Me
@@ -713,7 +713,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnVPFaktNacinPlacanja_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnVPFaktNacinPlacanja.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim formPROFAKTNAC As New RMFaktureNacinPlacanjaUpitna
             formPROFAKTNAC.myVS = VrsteSkladista.VeleprodajnoSkladiste
             formPROFAKTNAC.MdiParent = Me
@@ -726,7 +726,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnVPNormativStvarno_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnVPNormativStvarno.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim VPNORMAT As New RMNormativStvarnoForm
             ' This form takes the store as a plain number rather than a VrsteSkladista value: 1
             ' from the wholesale button, 2 from retail and 3 from production. Keep each button's
@@ -741,7 +741,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnMPNormativStvarno_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnMPNormativStvarno.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim VPNORMAT As New RMNormativStvarnoForm
             VPNORMAT.myVS = 2
             VPNORMAT.MdiParent = Me
@@ -753,7 +753,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnPRONormativStvarno_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnPRONormativStvarno.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim PRONORMAT As New RMNormativStvarnoForm
             PRONORMAT.myVS = 3
             PRONORMAT.MdiParent = Me
@@ -765,7 +765,7 @@ Partial Public Class MainForm
 
     '===================================================
     Private Sub btnPROPrizvedeniArtikli_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnPROPrizvedeniArtikli.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim formProizv As New RMPrometArtikalaUpitna
             formProizv.myVS = VrsteSkladista.ProizvodnoSkladiste
@@ -779,7 +779,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnVPUlaziPoDobavljacima_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnVPUlaziPoDobavljacima.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim FormUlazDobavljaci As New RMProdajaNabavkaUpitnaForm
             ' The same query form covers supplier inputs and customer sales. myPosiljalac picks
@@ -795,7 +795,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnVPProdajaPoKupcima_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnVPProdajaPoKupcima.ItemClick
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim FormVPProdajaPoKupcima As New RMProdajaNabavkaUpitnaForm
             FormVPProdajaPoKupcima.myPosiljalac = KarticePosiljalac.KarticaKupca

@@ -22,7 +22,7 @@ Partial Public Class MainForm
     Private Sub btnExportPeldaNia_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnExportPeldaNia.ItemClick
         ' This compares with the literal 1, while the handlers further down test OnlineOffLine.OnLine.
         ' Offline, no window is built and only the notice is shown.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             ' The wait cursor goes on before the constructor runs, so it covers the window's
             ' loading. This handler never turns it off.
             SetHourGlass(True)
@@ -39,7 +39,7 @@ Partial Public Class MainForm
 
     Private Sub btnExportNokiaPayroll_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnExportNokiaPayroll.ItemClick
 
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim myform As GKNokiaPayrollForm
             myform = New GKNokiaPayrollForm
@@ -51,7 +51,7 @@ Partial Public Class MainForm
     End Sub
     Private Sub btnExportSymerex_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnExportSymerex.ItemClick
 
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             Dim myform As GKExportSymerex
             myform = New GKExportSymerex

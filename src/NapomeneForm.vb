@@ -82,7 +82,7 @@ Public Class NapomeneForm
         Else
             Me.btnIzmjeni.Enabled = True : Me.btnBrisi.Enabled = True : Me.btnPrintaj.Enabled = True
         End If
-        If gOnlineOffLine = 0 Then ' nema prava mijenjanja u offline modu rada ..?!
+        If gOnlineOffLine = OnlineOffLine.OffLine Then ' nema prava mijenjanja u offline modu rada ..?!
             Me.btnIzmjeni.Enabled = False : Me.btnBrisi.Enabled = False : Me.btnNovi.Enabled = False
         End If
         If GetUser().UserRights(gFirmaGUID).mnuSIF = 0 Then
@@ -242,7 +242,7 @@ Public Class NapomeneForm
         If Not btnIzmjeni.Enabled Then Exit Sub
         If Me.GView.FocusedRowHandle < 0 Then Exit Sub
         ' Remarks with a negative ID cannot be edited while gOnlineOffLine is 1.
-        If CInt(Me.GView.GetRowCellDisplayText(Me.GView.FocusedRowHandle, colNAP_ID)) < 0 And gOnlineOffLine = 1 Then Exit Sub
+        If CInt(Me.GView.GetRowCellDisplayText(Me.GView.FocusedRowHandle, colNAP_ID)) < 0 And gOnlineOffLine = OnlineOffLine.OnLine Then Exit Sub
         myID = CInt(Me.GView.GetRowCellValue(Me.GView.FocusedRowHandle, colNAP_ID))
         ClearFields() : LockBasicWindow(True)
         txtNAP_TEXT.Text = CStr(GView.GetRowCellValue(Me.GView.FocusedRowHandle, colNAP_TEXT))
@@ -261,12 +261,12 @@ Public Class NapomeneForm
         ' is never deleted.
         If Me.GView.FocusedRowHandle = System.Int32.MinValue Or Me.GView.FocusedRowHandle = -2147483646 Then Exit Sub
         ' Negative IDs cannot be deleted while gOnlineOffLine is 1, and ID 0 is never deleted.
-        If CInt(Me.GView.GetRowCellDisplayText(Me.GView.FocusedRowHandle, colNAP_ID)) < 0 And gOnlineOffLine = 1 Then Exit Sub
+        If CInt(Me.GView.GetRowCellDisplayText(Me.GView.FocusedRowHandle, colNAP_ID)) < 0 And gOnlineOffLine = OnlineOffLine.OnLine Then Exit Sub
         Dim s As String = ""
         myRowIndex = 0 : myID = CInt(Me.GView.GetRowCellValue(Me.GView.FocusedRowHandle, colNAP_ID))
         If myID = 0 Then Exit Sub
         ShowYesNo(LR(2362, -1) & " " & Me.GView.GetRowCellValue(Me.GView.FocusedRowHandle, colNAP_TEXT), "", LR(21, -1), False)
-        If gYesNo = 0 Then Exit Sub
+        If gYesNo = ENUM_YES_NO.NO Then Exit Sub
         myRowIndex = Me.GView.FocusedRowHandle
         s = classNapomene.Brisi(myID)
         ' On success (empty result), focus moves one row up. When the first row was deleted, focus

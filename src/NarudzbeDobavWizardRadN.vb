@@ -303,7 +303,7 @@ Public Class NarudzbeDobavWizardRadN
 #Region "Button"
     Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click
         ' Next does nothing unless gOnlineOffLine is 1.
-        If gOnlineOffLine <> 1 Then
+        If gOnlineOffLine <> OnlineOffLine.OnLine Then
             Exit Sub
         End If
 

@@ -210,7 +210,7 @@ Public Class NarudzbeDobavWizardZag
         WService.ClientCredentials.UserName.Password = gAutoLoginPassword
         WService.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudRMServisi4"))
         ' 1 means online. Every other value skips the service call.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Try
                 If IsNumeric(Me.lblCode.Text) Then
                     bUspioDodavanje = WService.ZbirneNar_DodajJednuNarudzbuNaZbirnu(gFirmaGUID, currSelektRedKorpaID_ZBIRA, currSelektRedKorpaID, CInt(Me.lblCode.Text))
@@ -276,7 +276,7 @@ Public Class NarudzbeDobavWizardZag
         WService.ClientCredentials.UserName.Password = gAutoLoginPassword
         WService.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudRMServisi4"))
         Dim iNewID As Integer = 0
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Try
                 iNewID = WService.ZbirneNar_NovaNarudzba(gFirmaGUID, FMDT(Now, DateFormat.ShortDate), currSelektRedKorpaID)
                 WService.Close()
@@ -332,7 +332,7 @@ Public Class NarudzbeDobavWizardZag
             WService.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
             WService.ClientCredentials.UserName.Password = gAutoLoginPassword
             WService.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudRMServisi4"))
-            If gOnlineOffLine = 1 Then
+            If gOnlineOffLine = OnlineOffLine.OnLine Then
                 Try
                     bUspioBrisanje = WService.ZbirneNar_SkiniJednuNarudzbuIzZbirne(gFirmaGUID, currSelektRedKorpaID, iRMZ_ID, sPoruka)
                     WService.Close()
@@ -387,7 +387,7 @@ Public Class NarudzbeDobavWizardZag
         WService.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
         WService.ClientCredentials.UserName.Password = gAutoLoginPassword
         WService.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudRMServisi4"))
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Try
                 sPoruka = WService.ZbirneNar_ZakljuciNarudzbu(gFirmaGUID, CInt(Me.lblCode.Text))
                 WService.Close()
@@ -430,7 +430,7 @@ Public Class NarudzbeDobavWizardZag
             WService.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
             WService.ClientCredentials.UserName.Password = gAutoLoginPassword
             WService.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudRMServisi4"))
-            If gOnlineOffLine = 1 Then
+            If gOnlineOffLine = OnlineOffLine.OnLine Then
                 Try
                     ' Recalculates the quantities of the active order on the service. A returned
                     ' message is shown as a warning.

@@ -81,7 +81,7 @@ Public Class NarudzbeDobavZbirnaDetalji
 
     Private Sub btnOdbij_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnOdbij.Click
         ShowYesNo(mySifra & " - " & myNazivArtikla, "?", "", True)
-        If gYesNo <> 1 Then Exit Sub
+        If gYesNo <> ENUM_YES_NO.YES Then Exit Sub
         Dim ok As Boolean
         Try
             Dim ws As CloudRMServisi4.CloudRMServisi4Client = Klijent()

@@ -8,7 +8,7 @@ Public Class OffLineRazmjenaFrom
         Me.Text = "Cloud Status"
 
         ' Only 0 means offline; any other value of gOnlineOffLine shows online.
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             lblStatus.Text = "Client Status: OffLine"
         Else
             lblStatus.Text = "Client Status: OnLine"
@@ -33,13 +33,13 @@ Public Class OffLineRazmjenaFrom
     ''' whichever state was chosen.
     ''' </summary>
     Private Sub SimpleButton1_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton1.Click
-        gOnlineOffLine = 1
+        gOnlineOffLine = OnlineOffLine.OnLine
 
         Me.Close()
     End Sub
 
     Private Sub SimpleButton2_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton2.Click
-        gOnlineOffLine = 0
+        gOnlineOffLine = OnlineOffLine.OffLine
 
         Me.Close()
     End Sub

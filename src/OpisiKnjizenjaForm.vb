@@ -393,7 +393,7 @@ Public Class OpisiKnjizenjaForm
             myRowIndex = 0
             If myID.ToString <> Nothing Then
                 Call ShowYesNo(LR(2362, -1) & " " & GView.GetRowCellValue(GView.FocusedRowHandle, colOP_OPIS), "", LR(21, -1), False)
-                If gYesNo = 0 Then Exit Sub
+                If gYesNo = ENUM_YES_NO.NO Then Exit Sub
 
                 myRowIndex = GView.FocusedRowHandle
                 vratio = classOpisiKnjizenja.Brisi(myID)

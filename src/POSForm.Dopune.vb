@@ -297,7 +297,7 @@ Partial Public Class POSForm
 
     ''' <summary>Payments of credit invoices at the till (POSUplateForm, for the till's store).</summary>
     Private Sub UplateKredita()
-        If gOnlineOffLine <> 1 Then
+        If gOnlineOffLine <> OnlineOffLine.OnLine Then
             OpcijaNijeDostupnaUOffLine()
             Exit Sub
         End If
@@ -391,7 +391,7 @@ Partial Public Class POSForm
             End If
             If bTotaliNaPocetkuSmjena = 2 Then
                 ShowYesNo("Da li želite zatvoriti program sada?", "", "lorneTra EDI", False)
-                If gYesNo <> 0 Then
+                If gYesNo <> ENUM_YES_NO.NO Then
                     Application.Exit()
                     End
                 End If

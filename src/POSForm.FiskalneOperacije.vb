@@ -21,7 +21,7 @@ Partial Public Class POSForm
                 dtRacun = classPOSKasa.ReklamiraniRacunPoBFu(pozvaniBFZaStorno, GetKasa.Skladiste, GetKasa.Kasa, sPorukaReturn, OPAiD_KodStorniranja)
             End If
             Dim tmpIznos As Decimal
-            If gOnlineOffLine = 1 Or POSKasaLokalniSQL Then
+            If gOnlineOffLine = OnlineOffLine.OnLine Or POSKasaLokalniSQL Then
                 If Not String.IsNullOrEmpty(sPorukaReturn) Then
                     WarningMessage(sPorukaReturn)
                     Exit Sub
@@ -272,7 +272,7 @@ Partial Public Class POSForm
             Case FiskalniPrinter.CONFIG
                 Call PresjekStanja_Config()
         End Select
-        If gYesNo = 0 Then
+        If gYesNo = ENUM_YES_NO.NO Then
             If POSKasaVrsta = POSKasaLicenca.PUMPE Then
                 ' For pump licences the cut is recorded without closing the shift.
                 classPOSKasa.POS_PresjekUradjenBezZakljucenjaSMjene(GetKasa.Skladiste, GetKasa.Kasa)
@@ -335,7 +335,7 @@ Partial Public Class POSForm
         End If
         ' Only a nonzero answer proceeds. Fiscal readiness is checked after the confirmation, so a
         ' declined prompt never shows the warning.
-        If gYesNo <> 0 Then
+        If gYesNo <> ENUM_YES_NO.NO Then
             If Not bFiskalizacijaOK Then
                 WarningMessage(LR(2269, -1))
                 Exit Sub
@@ -418,7 +418,7 @@ Partial Public Class POSForm
                     ShowYesNo("Da li želite zatvoriti program sada?", "", "lorneTra EDI", False)
                     ' A zero answer closes only this form; any other answer ends the whole
                     ' program.
-                    If gYesNo = 0 Then
+                    If gYesNo = ENUM_YES_NO.NO Then
                         Me.Close()
                     Else
                         ' End terminates the process at once, after Application.Exit has asked the
@@ -429,7 +429,7 @@ Partial Public Class POSForm
                 End If
             Else
                 ShowYesNo("Da li želite zatvoriti program sada?", "", "lorneTra EDI", False)
-                If gYesNo = 0 Then
+                If gYesNo = ENUM_YES_NO.NO Then
                     Me.Close()
                 Else
                     Application.Exit()
@@ -454,7 +454,7 @@ Partial Public Class POSForm
             btnNefiskalniRezim.ImageIndex = 2
             NavBarRezimNefisk.SmallImageIndex = 2
             NavBarRezimNefisk.LargeImageIndex = 2
-            If gOnlineOffLine = 1 Then
+            If gOnlineOffLine = OnlineOffLine.OnLine Then
                 Dim DTKnjizenja = New DataTable("Fakture")
                 DTKnjizenja = PripremiDTKnjizenja()
                 If DTKnjizenja.Rows.Count > 0 Then

@@ -118,7 +118,7 @@ Partial Public Class POSForm
             Exit Sub
         End If
 
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             ' ClearSta runs before the prompt, so it has already run when the user cancels.
             ClearSta(True)
             sBrPredracuna = InputBox("Unesite broj predračuna od kojeg želite kreirati račun!", "Broj predračuna", "")
@@ -310,7 +310,7 @@ Partial Public Class POSForm
         bRazmjenaUToku = True
 
         Try
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             PrikaziProgres2Formu("Slanje računa u toku...molimo pričekajte")
             If FiskVrstaG = FiskalniPrinter.NSC OrElse FiskVrstaG = FiskalniPrinter.CONFIG Then
                 ' This wait blocks the calling thread for the whole time: 6 seconds for NSC and

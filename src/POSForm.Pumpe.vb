@@ -775,7 +775,7 @@ Partial Public Class POSForm
         parPar.sArtikalSifra = zaArtikal
 
         ' Stock is looked up only when online and only for a non-empty code.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             If Not String.IsNullOrEmpty(parPar.sArtikalSifra) Then
                 Dim lclArtikalRasBT As New BTPokreniThreadRAS
                 lclArtikalRasBT.ARTPar = parPar

@@ -268,7 +268,7 @@ Public Class PlateKreditiForm
             If rowHandle < 0 Then Exit Sub
             Dim rowid As Integer = CInt(GView.GetRowCellValue(rowHandle, colKR_ID))
             modPomocneFunkcije.ShowYesNo(LR(2362, -1) & " " & GView.GetRowCellValue(rowHandle, colRADNIK) & " - " & GView.GetRowCellValue(rowHandle, colKREDITOR), "", "lorneTra EDI", False)
-            If gYesNo = 0 Then Exit Sub
+            If gYesNo = ENUM_YES_NO.NO Then Exit Sub
 
             If classPlateKrediti.BrisiIzSifrarnika(rowid) Then
                 ' The confirmation dialog reports its answer through gYesNo, where 0 means no. The

@@ -117,7 +117,7 @@ Public Class PlateUpitnaIzvjestajiForm
                     Call ShowYesNo("Ova opcija će poslati eMail svim radnicima", "Da li želite nastaviti?", "POTVRDA", False)
                     ' A zero answer leaves before the hourglass is set and before any e-mail is
                     ' sent.
-                    If gYesNo = 0 Then Exit Sub
+                    If gYesNo = ENUM_YES_NO.NO Then Exit Sub
 
                     Call SetHourGlass(True)
 
@@ -202,7 +202,7 @@ Public Class PlateUpitnaIzvjestajiForm
 
                 Case 4
                     Call ShowYesNo("Ova opcija će poslati eMail svim radnicima", "Da li želite nastaviti?", "POTVRDA", False)
-                    If gYesNo = 0 Then Exit Sub
+                    If gYesNo = ENUM_YES_NO.NO Then Exit Sub
 
                     Call SetHourGlass(True)
 

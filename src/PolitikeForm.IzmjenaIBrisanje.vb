@@ -47,7 +47,7 @@ Partial Public Class PolitikeForm
 				ShowYesNo("Da li ste sigurni da želite obrisati SVE istekle politike?", LR(1811), "lorneTra EDI")
 				' A result of 0 cancels. The combo must be cleared here because Exit Sub skips the
 				' reset at the end.
-				If gYesNo = 0 Then
+				If gYesNo = ENUM_YES_NO.NO Then
 					cboOpcije.EditValue = Nothing
 					Exit Sub
 				End If
@@ -61,7 +61,7 @@ Partial Public Class PolitikeForm
 				' rows.
 				Dim naziv As String = NullToPrazno(GView.GetFocusedRowCellValue(colNaziv))
 				ShowYesNo("Da li ste sigurni da želite obrisati sve stavke politike " & naziv, LR(1811), "lorneTra EDI")
-				If gYesNo = 0 Then
+				If gYesNo = ENUM_YES_NO.NO Then
 					cboOpcije.EditValue = Nothing
 					Exit Sub
 				End If
@@ -132,7 +132,7 @@ Partial Public Class PolitikeForm
 		' Integer.MinValue is the grid's invalid row handle, meaning no row is focused.
 		If GView.FocusedRowHandle = Integer.MinValue Then Exit Sub
 		' Rows with a negative ID cannot be edited while gOnlineOffLine is 1.
-		If CInt(GView.GetFocusedRowCellValue(colPolitikaID)) < 0 AndAlso gOnlineOffLine = 1 Then Exit Sub
+		If CInt(GView.GetFocusedRowCellValue(colPolitikaID)) < 0 AndAlso gOnlineOffLine = OnlineOffLine.OnLine Then Exit Sub
 		' Fields are filled only when exactly one row is selected. With several selected, the form
 		' opens cleared but MyID still takes the focused row's ID.
 		Dim CurrentRowCount As Integer = GView.SelectedRowsCount
@@ -203,7 +203,7 @@ Partial Public Class PolitikeForm
 		If btnDelete.Enabled = False Then Exit Sub
 		' Negative handles, such as group rows or no focus, cannot be deleted.
 		If GView.FocusedRowHandle < 0 Then Exit Sub
-		If CInt(GView.GetRowCellDisplayText(GView.FocusedRowHandle, colPolitikaID)) < 0 And gOnlineOffLine = 1 Then Exit Sub
+		If CInt(GView.GetRowCellDisplayText(GView.FocusedRowHandle, colPolitikaID)) < 0 And gOnlineOffLine = OnlineOffLine.OnLine Then Exit Sub
 		Dim rezBrisanja As String = ""
 		Dim RowIndex As Integer = 0
 		Dim RowIDs As String = ""
@@ -225,7 +225,7 @@ Partial Public Class PolitikeForm
 			Exit Sub
 		End If
 
-		If gYesNo = 0 Then Exit Sub
+		If gYesNo = ENUM_YES_NO.NO Then Exit Sub
 		' This builds a comma list of IDs, for example "12,15,40".
 		For Each RowIndex In GView.GetSelectedRows
 			If RowIDs = "" Then

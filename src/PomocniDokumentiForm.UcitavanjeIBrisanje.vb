@@ -102,7 +102,7 @@ Partial Public Class PomocniDokumentiForm
         End If
 
         ' ShowYesNo sets gYesNo; 0 means the user declined.
-        If gYesNo = 0 Then
+        If gYesNo = ENUM_YES_NO.NO Then
             Exit Sub
         Else
             myFazRowIndex = GVZag.FocusedRowHandle
@@ -163,7 +163,7 @@ Partial Public Class PomocniDokumentiForm
             Exit Sub
         End If
 
-        If gYesNo = 0 Then
+        If gYesNo = ENUM_YES_NO.NO Then
             Exit Sub
         Else
             myFasRowIndex = GVSta.FocusedRowHandle

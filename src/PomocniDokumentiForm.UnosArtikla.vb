@@ -115,7 +115,7 @@ Partial Public Class PomocniDokumentiForm
                             ShowYesNo(LR(1502, -1), LR(1503, -1), LR(21, -1), False)
                             ' When gYesNo is 0 after the prompt, the code is cleared and Cancel
                             ' keeps focus here; otherwise the duplicate code is accepted.
-                            If gYesNo = 0 Then
+                            If gYesNo = ENUM_YES_NO.NO Then
                                 TE.EditValue = String.Empty
                                 lbnNaziv.Text = String.Empty
                                 e.Cancel = True
@@ -279,7 +279,7 @@ Partial Public Class PomocniDokumentiForm
 
     Private Sub btnImportExcel_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnImportExcel.ItemClick
         ' The Excel import uses the web service, so it is only available online.
-        If gOnlineOffLine <> 1 Then OpcijaNijeDostupnaUOffLine() : Exit Sub
+        If gOnlineOffLine <> OnlineOffLine.OnLine Then OpcijaNijeDostupnaUOffLine() : Exit Sub
         If Not (GVZag.FocusedRowHandle = GridControl.InvalidRowHandle Or GVZag.FocusedRowHandle = GridControl.AutoFilterRowHandle) Then
             Using F As New RMUpitnaImportExcel
                 F.mySkladiste = 0
@@ -353,7 +353,7 @@ Partial Public Class PomocniDokumentiForm
     End Sub
 
     Private Sub PopulateStanjaArtiklaPoSkladistima(ZaSifru As String)
-        If gOnlineOffLine <> 1 Then Exit Sub
+        If gOnlineOffLine <> OnlineOffLine.OnLine Then Exit Sub
         Dim vrsta As String = Nothing
         Dim datDok As Object = Nothing
         Dim stavkaId As Integer

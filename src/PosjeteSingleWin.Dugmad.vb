@@ -229,7 +229,7 @@ Partial Public Class PosjeteSingleWin
 
         ' Extras are only available online. The form is modeless, and ExtraCallBack refreshes the
         ' summary text when it reports back.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             SetHourGlass(True)
             fExtra = New ExtraSingle
             fExtra.Owner = Me

@@ -122,12 +122,12 @@ Partial Public Class PosjeteSingleWin
                 If FMDT(CDate(deOdRez.EditValue), DateFormat.ShortDate) < FMDT(Now(), DateFormat.ShortDate) Then
                     ShowYesNo("Datum iz prošlosti", LR(1503, -1), "lorneTra EDI", False)
                     ' Declining the prompt leaves the function with its default result, False.
-                    If gYesNo = 0 Then Exit Function
+                    If gYesNo = ENUM_YES_NO.NO Then Exit Function
                 End If
             Else
                 If FMDT(CDate(deOdBor.EditValue), DateFormat.ShortDate) < FMDT(Now(), DateFormat.ShortDate) Then
                     ShowYesNo("Datum iz prošlosti", LR(1503, -1), "lorneTra EDI", False)
-                    If gYesNo = 0 Then Exit Function
+                    If gYesNo = ENUM_YES_NO.NO Then Exit Function
                 End If
             End If
         End If

@@ -120,7 +120,7 @@ Public Class PrijenosGrupeForm
                     ShowYesNo(LR(2164, -1), LR(1811, -1), LR(20, -1), False)
 
                     ' Answering No cancels the whole change instead of returning to editing.
-                    If gYesNo = 0 Then
+                    If gYesNo = ENUM_YES_NO.NO Then
                         Status = 0
                         Me.DialogResult = DialogResult.Cancel
                         Me.Close()
@@ -166,7 +166,7 @@ Public Class PrijenosGrupeForm
 
                 ShowYesNo(LR(1810, -1), LR(1811, -1), LR(20, -1), False)
 
-                If gYesNo = 0 Then
+                If gYesNo = ENUM_YES_NO.NO Then
                     Me.DialogResult = DialogResult.Cancel
                     Me.Close()
                     Exit Sub
@@ -207,7 +207,7 @@ Public Class PrijenosGrupeForm
             ' Only the cached table is searched, by its primary key.
             If Not oRow Is Nothing Then
                 ShowYesNo(LR(3144, -1), LR(1811, -1), LR(20, -1), False)
-                If gYesNo = 0 Then
+                If gYesNo = ENUM_YES_NO.NO Then
                     Me.DialogResult = DialogResult.Cancel
                     Me.Close()
                     Exit Sub

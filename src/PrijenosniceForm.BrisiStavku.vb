@@ -20,7 +20,7 @@ Partial Public Class PrijenosniceForm
                             WarningMessage(LR(1060, -1))
                         Else
                             ' A value of 0 means offline, where deletion is not offered.
-                            If gOnlineOffLine = 0 Then
+                            If gOnlineOffLine = OnlineOffLine.OffLine Then
                                 OpcijaNijeDostupnaUOffLine()
                             Else
 
@@ -53,7 +53,7 @@ Partial Public Class PrijenosniceForm
 
                                 ' 0 here stops before anything is deleted on the server or in the
                                 ' grid.
-                                If gYesNo = 0 Then Exit Sub
+                                If gYesNo = ENUM_YES_NO.NO Then Exit Sub
 
                                 For Each myRowHandle In GVSta.GetSelectedRows
                                     If (ids = "") Then

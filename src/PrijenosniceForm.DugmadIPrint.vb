@@ -235,7 +235,7 @@ Partial Public Class PrijenosniceForm
 
     Private Function Union_FEFO() As String
         Dim ret As String = ""
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim x As String = ""
             x = classServisiRM.Fakture_FEFOUnion_Prijenosnice(GVZag.GetFocusedRowCellValue(colRMZ_ID))
 
@@ -251,7 +251,7 @@ Partial Public Class PrijenosniceForm
     Private Function Union_FEFO_Parcijalno() As String
 
         Dim ret As String = ""
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim x As String = ""
             x = classServisiRM.Fakture_FEFOUnion_Prijenosnice_Parcijalno(GVZag.GetFocusedRowCellValue(colRMZ_ID))
 
@@ -269,7 +269,7 @@ Partial Public Class PrijenosniceForm
     Private Function Prijenosnice_FEFO3(ByVal Datum As Date) As String
 
         Dim ret As String = ""
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim x As String = ""
             ' Documents dated before the cutoff skip the service call and return empty, so they
             ' print without this check.
@@ -347,7 +347,7 @@ Partial Public Class PrijenosniceForm
             ' country line.
             Dim polaznoSkladiste As String = NullToPrazno(GVZag.GetFocusedRowCellValue(colRMZ_VOZAC))
 
-            If gOnlineOffLine = 1 Then
+            If gOnlineOffLine = OnlineOffLine.OnLine Then
                 ' The check must answer exactly "OK". Any other reply is parsed, passed to
                 ' MyNotePad and stops the waybill.
                 If GetFirma().PracenjeFEFO = 4 Then

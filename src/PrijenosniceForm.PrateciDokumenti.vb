@@ -40,7 +40,7 @@ Partial Public Class PrijenosniceForm
 
         ' With FEFO tracking mode 4, printing needs an online check of the auxiliary records.
         ' Offline, that mode blocks printing entirely.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             If GetFirma.PracenjeFEFO = 4 Then
                 Dim poruka = FEFO4_ProvjeraUnesenePomocneEvidencije_Kalk_PRI(zagid, otacZagID, _vrstaDokumenta)
                 ' Any reply other than exactly "OK" is shown to the user and stops printing.
@@ -174,7 +174,7 @@ Partial Public Class PrijenosniceForm
         Dim gr As String = ""
         Select Case Ulaz
             Case 0
-                If gOnlineOffLine = 1 Then
+                If gOnlineOffLine = OnlineOffLine.OnLine Then
                     SetHourGlass(True)
                     Dim f As New EvidencijaSerBrPrenosnice()
                     f.MdiParent = Me.MdiParent
@@ -195,7 +195,7 @@ Partial Public Class PrijenosniceForm
                     OpcijaNijeDostupnaUOffLine()
                 End If
             Case 1
-                If gOnlineOffLine = 1 Then
+                If gOnlineOffLine = OnlineOffLine.OnLine Then
                     SetHourGlass(True)
                     Dim f As New EvidencijaSerBrForm()
                     f.MdiParent = Me.MdiParent
@@ -215,7 +215,7 @@ Partial Public Class PrijenosniceForm
                     OpcijaNijeDostupnaUOffLine()
                 End If
             Case 2
-                If gOnlineOffLine = 1 Then
+                If gOnlineOffLine = OnlineOffLine.OnLine Then
                     SetHourGlass(True)
                     Dim f As New EvidencijaSerBrForm()
                     f.MdiParent = Me.MdiParent
@@ -233,7 +233,7 @@ Partial Public Class PrijenosniceForm
                     OpcijaNijeDostupnaUOffLine()
                 End If
             Case 3
-                If gOnlineOffLine = 1 Then
+                If gOnlineOffLine = OnlineOffLine.OnLine Then
                     SetHourGlass(True)
                     Dim f As New EvidencijaSerBrForm()
                     f.MdiParent = Me.MdiParent
@@ -253,7 +253,7 @@ Partial Public Class PrijenosniceForm
                     OpcijaNijeDostupnaUOffLine()
                 End If
             Case 4
-                If gOnlineOffLine = 1 Then
+                If gOnlineOffLine = OnlineOffLine.OnLine Then
                     SetHourGlass(True)
                     Dim f As New EvidencijaSerBrPrenosnice()
                     f.MdiParent = Me.MdiParent
@@ -272,7 +272,7 @@ Partial Public Class PrijenosniceForm
                     OpcijaNijeDostupnaUOffLine()
                 End If
             Case 5
-                If gOnlineOffLine = 1 Then
+                If gOnlineOffLine = OnlineOffLine.OnLine Then
                     ShowYesNo(LR(3066), LR(1811), LR(21))
                     If gYesNo Then
                         ' The same three header values are passed to the service as in case 6.
@@ -291,7 +291,7 @@ Partial Public Class PrijenosniceForm
                     OpcijaNijeDostupnaUOffLine() : Exit Sub
                 End If
             Case 6
-                If gOnlineOffLine = 1 Then
+                If gOnlineOffLine = OnlineOffLine.OnLine Then
                     ShowYesNo(LR(3066), LR(1811), LR(21))
                     If gYesNo Then
                         gr = Prijenosnice_DodavanjeRokovaNedostajucih(GVZag.GetFocusedRowCellValue(colRMZ_ID), _
@@ -307,7 +307,7 @@ Partial Public Class PrijenosniceForm
                     OpcijaNijeDostupnaUOffLine() : Exit Sub
                 End If
             Case 7
-                If gOnlineOffLine = 1 Then
+                If gOnlineOffLine = OnlineOffLine.OnLine Then
                     Union_FEFO()
                 Else
                     OpcijaNijeDostupnaUOffLine() : Exit Sub

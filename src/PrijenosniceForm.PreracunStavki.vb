@@ -137,7 +137,7 @@ Partial Public Class PrijenosniceForm
         Dim skladiste1 As Integer
         skladiste1 = GVZag.GetFocusedRowCellValue(colRMZ_SKLADISTE)
 
-        If gOnlineOffLine = 1 Then 'ONLINE
+        If gOnlineOffLine = OnlineOffLine.OnLine Then 'ONLINE
             Dim OnlineCount As Integer
             OnlineCount = CType(GCSta.DataSource, DataTable).Rows.Count
 

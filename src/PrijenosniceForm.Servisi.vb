@@ -130,7 +130,7 @@ Partial Public Class PrijenosniceForm
         Call ShowYesNo("SERVIS " & btnServisPraznjenjePolaznog.Caption & ".", LR(2154, -1), LR(21, -1), False)
 
         ' ShowYesNo reports the answer through gYesNo. Any nonzero value counts as confirmation.
-        If gYesNo <> 0 Then
+        If gYesNo <> ENUM_YES_NO.NO Then
             Dim DokumentID As Integer = GVZag.GetFocusedRowCellValue(colRMZ_ID)
             Dim OtacID As Integer = GVZag.GetFocusedRowCellValue(colRMZ_OTAC_ID)
             Dim Sklad1 As Integer = GVZag.GetFocusedRowCellValue(colRMZ_SKLADISTE)
@@ -335,7 +335,7 @@ Partial Public Class PrijenosniceForm
 
     Private Sub ServisZT(ByVal iVrsta As Short)
         ' Spreading dependent costs runs only online, when gOnlineOffLine = 1.
-        If gOnlineOffLine <> 1 Then
+        If gOnlineOffLine <> OnlineOffLine.OnLine Then
             Call WarningMessage(LR(2053, -1))
             Exit Sub
         End If
@@ -421,7 +421,7 @@ Partial Public Class PrijenosniceForm
     End Sub
 
     Private Sub PopulateGridZavisnihAsync(ByVal zaOtacID As Integer)
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim myKontrol As New classRMZag(Me, "Zavisni", Me.Name)
             ' The lambda captures zaOtacID, so the thread loads the document given at call time
             ' even if focus moves later.

@@ -174,7 +174,7 @@ Partial Public Class PrijenosniceForm
 
         ' Headers are saved only online. Offline, the function returns False and nothing is added
         ' to dtZag.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim myAsync As New classRMSnimiZagAsync(Me, isNew, clZag, Name.ToLower, "", "")
             myAsync.iTip = 5
             If GVZavTroskovi.RowCount > 0 Then
@@ -262,7 +262,7 @@ Partial Public Class PrijenosniceForm
         ' Online, a negative header ID means the server has not yet confirmed the header. The IDs
         ' are read again from the focused grid row, which SnimiZagEnd updates once the server
         ' replies.
-        If gOnlineOffLine = 1 AndAlso (zagid < 0 Or otacZagID < 0) Then
+        If gOnlineOffLine = OnlineOffLine.OnLine AndAlso (zagid < 0 Or otacZagID < 0) Then
             'istekao cache prije nego sto je i snimljno
             zagid = CInt(GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colRMZ_ID))
             otacZagID = CInt(GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colRMZ_OTAC_ID))
@@ -317,7 +317,7 @@ Partial Public Class PrijenosniceForm
                     If GetUser.UserRights(gFirmaGUID).Rabat_Kolicina > 0 Then
                         If DaLiTrebaProvjeraKolicineFEFO3(txtSifra.Text) Then
                             ShowYesNo(LR(346) & " " & txtSifra.Text & " " & LR(1875), LR(1503), "lorneTra EDI", False)
-                            If gYesNo = 0 Then
+                            If gYesNo = ENUM_YES_NO.NO Then
                                 ceKolicina.Focus()
                                 Return False
                             End If
@@ -461,7 +461,7 @@ Partial Public Class PrijenosniceForm
 
         ' The incoming row in ulazniDS goes only to the online save. Offline, only clSta goes
         ' into the cache table.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim myAsync As New classRMSnimiStaAsync(Me, isNew, "", clSta, Me.Name)
             myAsync.iTip = 5
             myAsync.pomocniDS = ulazniDS

@@ -43,7 +43,7 @@ Partial Public Class PrijenosniceForm
 
         ' Offline only. A failed merge is ignored and the form goes on loading without those cache
         ' rows.
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
 
             Try
                 classRMOffLine.cachoRM.Merge(XML_Cache("RM").Copy)
@@ -571,7 +571,7 @@ Partial Public Class PrijenosniceForm
 
         xDTGodine.Rows.Add(xDD)
 
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
 
             Dim myData As New classRMZag
 

@@ -214,7 +214,7 @@ Partial Public Class PrijenosniceForm
                 If JeDodan Then
                     ShowYesNo(LR(1502), LR(1503), LR(21), False)
                     ' Answering no cancels validation, so focus stays on the field.
-                    If gYesNo = 0 Then
+                    If gYesNo = ENUM_YES_NO.NO Then
                         txt.EditValue = String.Empty
                         lbnSifra.Text = String.Empty
 
@@ -323,7 +323,7 @@ Partial Public Class PrijenosniceForm
             Exit Sub
         End If
 
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             OpcijaNijeDostupnaUOffLine()
             Exit Sub
         End If
@@ -347,7 +347,7 @@ Partial Public Class PrijenosniceForm
         Else
             Exit Sub
         End If
-        If gYesNo = 0 Then Exit Sub
+        If gYesNo = ENUM_YES_NO.NO Then Exit Sub
         CheckDDC = False
         For Each cInd In GVZag.GetSelectedRows
             'Provjera Jel svi imaju prazno DDC

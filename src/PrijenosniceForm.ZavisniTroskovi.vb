@@ -75,7 +75,7 @@ Partial Public Class PrijenosniceForm
         If GVZavTroskovi.FocusedRowHandle >= 0 Then
             ShowYesNo(LR(2362), GVZavTroskovi.GetRowCellValue(GVZavTroskovi.FocusedRowHandle, colTRO_NAZIV), "lorneTra EDI", False)
             ' The row is removed only when the confirmation left gYesNo non-zero.
-            If gYesNo <> 0 Then
+            If gYesNo <> ENUM_YES_NO.NO Then
                 GVZavTroskovi.DeleteRow(GVZavTroskovi.FocusedRowHandle)
                 ' AcceptChanges removes the deleted row from the table at once instead of leaving
                 ' it marked Deleted, so no pending deletion is left in the grid's DataTable.
@@ -94,7 +94,7 @@ Partial Public Class PrijenosniceForm
         Dim row As DataRow
         ' Only mode 1 edits the grid's own table; the other mode writes into the cached
         ' tblRMZavisni table and then reloads the grid from it.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             If GCZavTroskovi.DataSource Is Nothing Then
                 ' With no data yet, an empty copy of the cached table's schema becomes the data
                 ' source so NewRow and Find work.
@@ -181,7 +181,7 @@ Partial Public Class PrijenosniceForm
 
 #Region "Knjiženje"
     Private Sub Knjizi()
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             WarningMessage(LR(2746))
             Exit Sub
         End If
@@ -191,7 +191,7 @@ Partial Public Class PrijenosniceForm
 
         If btnKnjizi.Enabled = False Then Exit Sub
         ' Together with the check above, posting goes on only when gOnlineOffLine is exactly 1.
-        If gOnlineOffLine <> 1 Then Exit Sub
+        If gOnlineOffLine <> OnlineOffLine.OnLine Then Exit Sub
 
         Dim m = MoguLiDodatiRekord()
         ' A result of 1 ends the whole process; End stops it without further form events.
@@ -342,7 +342,7 @@ Partial Public Class PrijenosniceForm
 
     Private Sub PopulateStanjaArtiklaPoSkladistima(ZaSifru As String)
         'thread varijanta
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             ' Stock is not queried for this item kind; dashes are shown instead.
             If myArtikalStruktura.Vrsta = "347" Then
                 lbnKnjigStanje1.Text = "-"

@@ -127,7 +127,7 @@ Partial Public Class PutniInoForm
         Dim myBroj As String = NullToPrazno(GView.GetFocusedRowCellValue(colPI_BROJ))
         If myBroj = "" Then Exit Sub
         ShowYesNo(LR(2362, -1) & " " & myBroj, "", LR(21, -1), False)
-        If gYesNo = 0 Then Exit Sub
+        If gYesNo = ENUM_YES_NO.NO Then Exit Sub
         myRowIndex = GView.FocusedRowHandle
         Dim myError As String = classPutniIno.Brisi(myBroj, CDate(GView.GetFocusedRowCellValue(colPI_NAPUTDAN)))
         If myError <> "" Then

@@ -24,7 +24,7 @@ Public Class PutniNaloziForm
         Dim ima As Boolean = (GView.RowCount > 0)
         btnBrisi.Enabled = ima
         btnPrintaj.Enabled = ima
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             btnNovi.Enabled = False
             btnSnimi.Enabled = False
             btnBrisi.Enabled = False

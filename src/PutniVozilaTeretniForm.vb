@@ -56,7 +56,7 @@ Public Class PutniVozilaTeretniForm
 
         ' This runs after the row-count branch so rights and offline mode override it. Printaj
         ' keeps its row-count state.
-        If GetUser.UserRights.Item(gFirmaGUID).Sifrarnici = 1 Or gOnlineOffLine = 0 Then
+        If GetUser.UserRights.Item(gFirmaGUID).Sifrarnici = 1 Or gOnlineOffLine = OnlineOffLine.OffLine Then
             btnIzmjeni.Enabled = False
             btnBrisi.Enabled = False
             btnNovi.Enabled = False

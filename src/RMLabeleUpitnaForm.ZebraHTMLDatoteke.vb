@@ -30,7 +30,7 @@ Partial Public Class RMLabeleUpitnaForm
                 sLabelaID = .GetKeyValueByDisplayText(sLabelaNaziv)
                 ShowYesNo(LR(883, -1) & " " & sLabelaNaziv, "", LR(21, -1), False)
                 ' Answering no leaves both the table and the file untouched.
-                If gYesNo = 0 Then Return
+                If gYesNo = ENUM_YES_NO.NO Then Return
             End If
         End With
 
@@ -307,7 +307,7 @@ Partial Public Class RMLabeleUpitnaForm
                 insertFlag = False
                 sLabelaID = .GetKeyValueByDisplayText(sLabelaNaziv)
                 ShowYesNo(LR(883, -1) & " " & sLabelaNaziv, "", LR(21, -1), False)
-                If gYesNo = 0 Then Return
+                If gYesNo = ENUM_YES_NO.NO Then Return
             End If
         End With
 

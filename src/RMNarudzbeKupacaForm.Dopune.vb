@@ -111,7 +111,7 @@ Partial Public Class RMNarudzbeKupacaForm
 
     ''' <summary>Stock of the item per warehouse into GCSkladista, read on a thread as PrijenosniceForm does.</summary>
     Private Sub PopulateStanjaArtiklaPoSkladistima(ByVal ZaSifru As String)
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             If myArtikalStruktura.Vrsta = "347" Then
                 GCSkladista.DataSource = Nothing
                 Exit Sub
@@ -309,7 +309,7 @@ Partial Public Class RMNarudzbeKupacaForm
     ''' thread that reports through ExcelProgesCallback.
     ''' </summary>
     Private Sub btnImportExcel_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnImportExcel.ItemClick
-        If gOnlineOffLine <> 1 Then
+        If gOnlineOffLine <> OnlineOffLine.OnLine Then
             OpcijaNijeDostupnaUOffLine()
             Exit Sub
         End If

@@ -30,7 +30,7 @@ Partial Public Class RMNarudzbeKupacaForm
             ' user answers Yes; gYesNo 0 is No.
             If GVZag.GetFocusedRowCellValue(colRMZ_POS_STATUS) > 1 Then
                 ShowYesNo(LR(3137, -1) & " " & GVZag.GetFocusedRowCellValue(colPOS_STATUS), LR(1811, -1), "lorneTra EDI", False)
-                If gYesNo = 0 Then Exit Sub
+                If gYesNo = ENUM_YES_NO.NO Then Exit Sub
             End If
 
             ClearStavke()
@@ -111,7 +111,7 @@ Partial Public Class RMNarudzbeKupacaForm
             zagid = GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colRMZ_ID)
             If GVZag.GetFocusedRowCellValue(colRMZ_POS_STATUS) > 1 Then
                 ShowYesNo(LR(3137, -1) & " " & GVZag.GetFocusedRowCellValue(colPOS_STATUS), LR(1811, -1), "lorneTra EDI", False)
-                If gYesNo = 0 Then Exit Sub
+                If gYesNo = ENUM_YES_NO.NO Then Exit Sub
             End If
 
             ' Runs only after the status confirmation, so a user who confirms with no line item

@@ -358,7 +358,7 @@ Partial Public Class RMNarudzbeKupacaForm
 
         xDTGodine.Rows.Add(dtRow)
 
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
 
             Dim clRMZ As New classRMZag()
 
@@ -742,7 +742,7 @@ Partial Public Class RMNarudzbeKupacaForm
 
             ' The contract items load only in online mode and only for a nonzero contract ID.
             ' NullToNula turns a null into 0.
-            If gOnlineOffLine = 1 Then
+            If gOnlineOffLine = OnlineOffLine.OnLine Then
                 Dim ugovorID As Decimal = NullToNula(GVZag.GetRowCellValue(e.FocusedRowHandle, Me.colRMZ_REAL_UGOVORID))
 
                 If ugovorID <> 0 Then

@@ -217,7 +217,7 @@ Partial Public Class RMNarudzbeKupacaForm
                         ShowYesNo(LR(1502, -1), LR(1503, -1), LR(21, -1), False)
                         ' gYesNo = 0 means the user declined adding the duplicate. The entry is
                         ' cleared and focus is kept. Yes keeps the duplicate line.
-                        If gYesNo = 0 Then
+                        If gYesNo = ENUM_YES_NO.NO Then
                             tmpTE.EditValue = String.Empty
                             Me.lbnKataloski.Text = String.Empty
                             Me.lbnNaziv.Text = String.Empty
@@ -352,7 +352,7 @@ Partial Public Class RMNarudzbeKupacaForm
             Exit Sub
         End If
 
-        If gYesNo = 0 Then Exit Sub
+        If gYesNo = ENUM_YES_NO.NO Then Exit Sub
 
         pomCTRL = False
         For Each x As Integer In GVZag.GetSelectedRows()
@@ -414,7 +414,7 @@ Partial Public Class RMNarudzbeKupacaForm
         ' status.
         If Me.GVZag.GetFocusedRowCellValue(colRMZ_POS_STATUS) > 1 Then
             ShowYesNo(LR(3137, -1) & " " & Me.GVZag.GetFocusedRowCellValue(colPOS_STATUS), LR(1811, -1), "lorneTra EDI", False)
-            If gYesNo = 0 Then Exit Sub
+            If gYesNo = ENUM_YES_NO.NO Then Exit Sub
         End If
 
         Dim control As String = ""
@@ -437,7 +437,7 @@ Partial Public Class RMNarudzbeKupacaForm
             Exit Sub
         End If
 
-        If gYesNo = 0 Then Exit Sub
+        If gYesNo = ENUM_YES_NO.NO Then Exit Sub
 
         For Each x As Integer In GVSta.GetSelectedRows()
             row = x

@@ -199,7 +199,7 @@ Partial Public Class RMNarudzbeKupacaForm
 
         ' The header is written in the background only in online mode. oldID carries the temporary
         ' zagid so SnimiZagEnd can find the grid row and put newID in its place.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             ' Create the thread object. This does not start the thread.
             Dim classSnimiZagAsync = New classRMSnimiZagAsync(Me, isNew, clZag, Me.Name.ToLower, "", "")
             classSnimiZagAsync.iTip = 0
@@ -246,7 +246,7 @@ Partial Public Class RMNarudzbeKupacaForm
                 clZag.IzmjeniDataRow(clZag, GVZag.GetDataRow(myFazRowIndex))
             End If
             ' Tender items are loaded only when online and when a non-zero tender is chosen.
-            If gOnlineOffLine = 1 AndAlso GLETenderi.EditValue IsNot Nothing Then
+            If gOnlineOffLine = OnlineOffLine.OnLine AndAlso GLETenderi.EditValue IsNot Nothing Then
                 If GLETenderi.EditValue <> 0 Then
                     NapuniUgovorneStavke(GLETenderi.EditValue)
                 End If
@@ -432,7 +432,7 @@ Partial Public Class RMNarudzbeKupacaForm
         End With
 
         ' Create the thread object. This does not start the thread.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim classSnimiStaAsync = New classRMSnimiStaAsync(Me, isNew, String.Empty, clSta, Me.Name)
             classSnimiStaAsync.iTip = 0
             classSnimiStaAsync.pomocniDS = Nothing

@@ -79,7 +79,7 @@ Partial Public Class RadniNalogForm
                   GVArtikli.GetRowCellValue(GVArtikli.FocusedRowHandle, colRMS_SIFRA2) & " - " &
                   GVArtikli.GetRowCellValue(GVArtikli.FocusedRowHandle, colART_NAZIV2))
         ' gYesNo is 0 when the user answered No.
-        If gYesNo <> 0 Then
+        If gYesNo <> ENUM_YES_NO.NO Then
             ' brisi artikl
             GVArtikli.DeleteRow(GVArtikli.FocusedRowHandle)
             ' AcceptChanges removes the deleted row from the table for good, so it is not kept as
@@ -146,7 +146,7 @@ Partial Public Class RadniNalogForm
     Private Sub PopulateStanjaArtiklaPoSkladistima(ZaSifru As String)
         ' Stock is looked up only in online mode; offline, the labels keep whatever they showed
         ' before.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             ' For Vrsta "347" no lookup is made and both labels show a dash.
             If myArtikalStruktura.Vrsta = "347" Then
                 lbnKnjigStanje.Text = "-"
@@ -310,7 +310,7 @@ Partial Public Class RadniNalogForm
 
     Private Sub DaLiPostojePodNalozi(zagID As Integer, SkladID As Integer, Partner As String, UgovorID As Integer,
                                      PrateciDok As String, Vezni As String, KrajnjiDatumOsnovnog As Date)
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim myCloudProxy As New CloudRMServisi3.CloudRMServisi3Client()
             Dim msg = ""
 
@@ -328,7 +328,7 @@ Partial Public Class RadniNalogForm
                         WarningMessage(msg.Substring(6))
                     Else
                         ShowYesNo(LR(3038), LR(3039))
-                        If gYesNo = 0 Then
+                        If gYesNo = ENUM_YES_NO.NO Then
                             Return
                         Else
                             msg = ""

@@ -93,7 +93,7 @@ Partial Public Class RadniNalogForm
     Private Sub KreiranjeRadnihNalogaIzDnevnihFaktura()
         ' The service is called only when gOnlineOffLine is 1. Any other value shows the
         ' unavailable message.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Using frm As New LineWin.RadniNaloziServisi
                 frm.mySkladiste = _Konto
                 frm.SetCallback = AddressOf KreiranjeIzServisaCallback
@@ -109,7 +109,7 @@ Partial Public Class RadniNalogForm
     End Sub
 
     Private Sub UpdateNCMaterijala(jeLiSve As Boolean)
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             ' A focused item row is required even when all rows are sent.
             If Not (GVSta.FocusedRowHandle = GridControl.InvalidRowHandle Or GVSta.FocusedRowHandle = GridControl.AutoFilterRowHandle) Then
                 SetHourGlass(True)

@@ -533,7 +533,7 @@ Partial Public Class RadniNalogForm
         ' Import needs a warehouse (_Konto > 0) and online mode (gOnlineOffLine = 1). After the
         ' dialog closes, the headers are reloaded to show the imported orders.
         If _Konto > 0 Then
-            If gOnlineOffLine = 1 Then
+            If gOnlineOffLine = OnlineOffLine.OnLine Then
                 Using import As New RMUpitnaImportRNForm
                     import.polaznoSkladiste = _Konto
                     import.ShowDialog(Me)
@@ -661,7 +661,7 @@ Partial Public Class RadniNalogForm
 
         ' Available only online. Offline, the user gets the unavailable-option message and nothing
         ' opens.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Using modal As New RadninaloziOdDokumenata
                 modal.mySkladiste = _Konto
                 ' The dialog calls SvakeOdPrijenosnicaCallback, which reloads the items of the

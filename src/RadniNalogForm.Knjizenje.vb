@@ -154,14 +154,14 @@ Partial Public Class RadniNalogForm
 
 #Region "KnjiženjeDokumenata"
     Private Sub Knjizi()
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             WarningMessage(LR(2746, -1))
             Return
         End If
         If GVZag.RowCount = 0 OrElse CType(GVZag.FocusedRowHandle = Int32.MinValue Or GVZag.FocusedRowHandle = -2147483646, Integer) Then Return
         ' Posting needs gOnlineOffLine exactly 1. Value 0 is warned about above, and any other
         ' value returns silently.
-        If Not btnKnjizi.Enabled OrElse gOnlineOffLine <> 1 Then Return
+        If Not btnKnjizi.Enabled OrElse gOnlineOffLine <> OnlineOffLine.OnLine Then Return
         If MoguLiDodatiRekord() = 1 Then
             WarningMessage(LR(1010, -1) & vbNewLine & LR(1011, -1) & vbNewLine & vbNewLine & LR(735, -1))
             ' End terminates the process immediately after Application.Exit. Without it, execution

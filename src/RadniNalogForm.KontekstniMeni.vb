@@ -235,7 +235,7 @@ Partial Public Class RadniNalogForm
 
         Select Case Ulaz
             Case 1  'UPIS NA ZAGLAVLJU
-                If Not gOnlineOffLine = 1 Then
+                If Not gOnlineOffLine = OnlineOffLine.OnLine Then
                     OpcijaNijeDostupnaUOffLine()
                     Exit Sub
                 End If
@@ -258,7 +258,7 @@ Partial Public Class RadniNalogForm
                 OBJ.Show()
 
             Case 2  'UPIS NA ZAGLAVLJU
-                If Not gOnlineOffLine = 1 Then
+                If Not gOnlineOffLine = OnlineOffLine.OnLine Then
                     OpcijaNijeDostupnaUOffLine()
                     Exit Sub
                 End If
@@ -277,7 +277,7 @@ Partial Public Class RadniNalogForm
                 OBJ.Show()
 
             Case 3  'UPIS NA ZAGLAVLJU && NA STAVKI dokumenta
-                If Not gOnlineOffLine = 1 Then
+                If Not gOnlineOffLine = OnlineOffLine.OnLine Then
                     OpcijaNijeDostupnaUOffLine()
                     Exit Sub
                 End If
@@ -296,7 +296,7 @@ Partial Public Class RadniNalogForm
                 OBJ.Show()
 
             Case 4  'UPIS NA ZAGLAVLJU && NA STAVKI dokumenta
-                If Not gOnlineOffLine = 1 Then
+                If Not gOnlineOffLine = OnlineOffLine.OnLine Then
                     OpcijaNijeDostupnaUOffLine()
                     Exit Sub
                 End If
@@ -315,7 +315,7 @@ Partial Public Class RadniNalogForm
                 OBJ.Show()
 
             Case 5  'SAMO ZA UCD
-                If Not gOnlineOffLine = 1 Then
+                If Not gOnlineOffLine = OnlineOffLine.OnLine Then
                     OpcijaNijeDostupnaUOffLine()
                     Exit Sub
                 End If
@@ -339,7 +339,7 @@ Partial Public Class RadniNalogForm
                 frmUCD.Show()
 
             Case 6  'PREGLED POMOCNE EVIDENCIJE
-                If Not gOnlineOffLine = 1 Then
+                If Not gOnlineOffLine = OnlineOffLine.OnLine Then
                     OpcijaNijeDostupnaUOffLine()
                     Exit Sub
                 End If
@@ -360,7 +360,7 @@ Partial Public Class RadniNalogForm
                 Call classServisiRM.Servis_ExportDeklaracija(GVZag.GetFocusedRowCellValue(colRMZ_OTAC_ID), True, VrsteDokumenata.RadniNalog, GVZag.GetFocusedRowCellValue(colRMZ_TKM))
 
             Case 9  'GENERISANJE ŠKARTA 
-                If Not gOnlineOffLine = 1 Then
+                If Not gOnlineOffLine = OnlineOffLine.OnLine Then
                     OpcijaNijeDostupnaUOffLine()
                     Exit Sub
                 End If
@@ -382,7 +382,7 @@ Partial Public Class RadniNalogForm
                 ShowYesNo("Ovaj servis će smanjiti količine materijala za unesene vrijednosti u šifrarniku materijala i potom preračunati vrijednost cijelog radnog naloga.", "Ovu opciju možete koristiti samo jednom na radnom nalogu i nepovratna je." & vbNewLine & "Da li želite nastaviti?", "lorneTra EDI", False)
                 ' ShowYesNo leaves the user's answer in gYesNo, and 0 means the user declined. The
                 ' step cannot be undone, so nothing runs before this check.
-                If gYesNo = 0 Then Exit Sub
+                If gYesNo = ENUM_YES_NO.NO Then Exit Sub
 
                 ' An empty reply means success. The order is marked with -40 and the user is told
                 ' it is done.
@@ -404,7 +404,7 @@ Partial Public Class RadniNalogForm
                 End If
 
             Case 10  'UNOS ROKOVA USTEDE
-                If Not gOnlineOffLine = 1 Then
+                If Not gOnlineOffLine = OnlineOffLine.OnLine Then
                     OpcijaNijeDostupnaUOffLine()
                     Exit Sub
                 End If
@@ -422,7 +422,7 @@ Partial Public Class RadniNalogForm
                 OBJ.Show()
 
             Case 11  'UNOS ROKOVA USTEDE
-                If Not gOnlineOffLine = 1 Then
+                If Not gOnlineOffLine = OnlineOffLine.OnLine Then
                     OpcijaNijeDostupnaUOffLine()
                     Exit Sub
                 End If

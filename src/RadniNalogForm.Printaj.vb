@@ -23,7 +23,7 @@ Partial Public Class RadniNalogForm
         End If
 
         ' The line check runs only when gOnlineOffLine is 1.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim sifra As Decimal
             Dim broj = CType(GCSta.DataSource, DataTable).Rows.Count
             ' The number of lines returned for zagId must equal the number of rows bound to GCSta.

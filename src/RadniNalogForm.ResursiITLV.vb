@@ -237,7 +237,7 @@ Partial Public Class RadniNalogForm
         ' Years load on a background thread and are merged into xDTGodine, which is already bound
         ' to cboGodina. The "Dnevnik" row is added first, so it is still offered when the thread
         ' is not started or returns nothing.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim myGodinaClass As New classRMZag()
             myGodinaClass.ClientForm = Me
             myGodinaClass.P09_RMZ_VD = VrsteDokumenata.RadniNalog

@@ -104,7 +104,7 @@ Partial Public Class RadniNalogForm
         Dim nivo As Byte = 0
         If cePoNormativu.Checked = True Then
             ShowYesNo(LR(1924), LR(1925), "lorneTra EDI", FALSE)
-            If gYesNo = 0 Then
+            If gYesNo = ENUM_YES_NO.NO Then
                 txtBroj.Focus()
                 Return FALSE
             End If
@@ -163,7 +163,7 @@ Partial Public Class RadniNalogForm
         End With
 
         ' Saving is only available online. Offline, Ok becomes False, so no grid row is added.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim SnimiZagMod = New classRMSnimiZagAsync(Me, isNew, zag, Me.Name.ToLower, "", "")
             SnimiZagMod.iTip = 3 + nivo
             SnimiZagMod.pomocniDT = dtZagArtikal
@@ -227,7 +227,7 @@ Partial Public Class RadniNalogForm
 
         ' Removing lines needs both a removed product and the user's confirmation.
         ShowYesNo(LR(2362), LR(3382), "lorneTra EDI", FALSE)
-        If gYesNo = 0 Then
+        If gYesNo = ENUM_YES_NO.NO Then
             Return Ok
         End If
 
@@ -349,7 +349,7 @@ Partial Public Class RadniNalogForm
 
         ' Negative ids mean the header has not yet come back from the background save. They are
         ' reread from the focused row, which SnimiZagEnd updates.
-        If gOnlineOffLine = 1 AndAlso (zagId < 0 Or otacZagId < 0) Then
+        If gOnlineOffLine = OnlineOffLine.OnLine AndAlso (zagId < 0 Or otacZagId < 0) Then
             zagId = GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colRMZ_ID)
             otacZagId = GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colRMZ_OTAC_ID)
             If zagId < 0 Or otacZagId < 0 Then
@@ -407,7 +407,7 @@ Partial Public Class RadniNalogForm
                 Dim myDatDok As Date = GVZag.GetFocusedRowCellValue(Me.colRMZ_DATDOK)
                 If deRok.EditValue <= myDatDok Then
                     ShowYesNo("Datum Rok je stariji od Datuma Fakture", "Da li želite nastaviti?", "UPOZORENJE", False)
-                    If gYesNo = 0 Then
+                    If gYesNo = ENUM_YES_NO.NO Then
                         Return FALSE
                     End If
                 End If
@@ -480,7 +480,7 @@ Partial Public Class RadniNalogForm
 
         End With
 
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim SnimiStaMod = New classRMSnimiStaAsync(Me, isNew, String.Empty, clSta, Me.Name)
             SnimiStaMod.iTip = 3
             SnimiStaMod.pomocniDS = Nothing

@@ -94,7 +94,7 @@ Partial Public Class RadniNalogForm
                     ShowYesNo(LR(1502), LR(1503), LR(21), False)
                     ' gYesNo = 0 is the No answer: the code is cleared and e.Cancel keeps focus in
                     ' the field.
-                    If gYesNo = 0 Then
+                    If gYesNo = ENUM_YES_NO.NO Then
                         ctl.EditValue = String.Empty
                         lbnSifra.Text = String.Empty
                         e.Cancel = True
@@ -181,7 +181,7 @@ Partial Public Class RadniNalogForm
 
         If GVZag.FocusedRowHandle = Integer.MinValue Or GVZag.FocusedRowHandle = GridControl.AutoFilterRowHandle Then Exit Sub
 
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             OpcijaNijeDostupnaUOffLine()
             Exit Sub
         End If
@@ -208,7 +208,7 @@ Partial Public Class RadniNalogForm
         Else
             Exit Sub
         End If
-        If gYesNo = 0 Then Exit Sub
+        If gYesNo = ENUM_YES_NO.NO Then Exit Sub
 
         Dim c As Boolean = False
 
@@ -263,7 +263,7 @@ Partial Public Class RadniNalogForm
         If GVZag.FocusedRowHandle = Integer.MinValue Or GVZag.FocusedRowHandle = GridControl.AutoFilterRowHandle Then Exit Sub
         If GVSta.FocusedRowHandle = Integer.MinValue Or GVSta.FocusedRowHandle = GridControl.AutoFilterRowHandle Then Exit Sub
 
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             OpcijaNijeDostupnaUOffLine()
             Exit Sub
         End If
@@ -289,7 +289,7 @@ Partial Public Class RadniNalogForm
         Else
             Exit Sub
         End If
-        If gYesNo = 0 Then Exit Sub
+        If gYesNo = ENUM_YES_NO.NO Then Exit Sub
 
         ' s is a comma list of line IDs, e.g. "12,15".
         For Each r In CType(GVSta, ColumnView).GetSelectedRows

@@ -99,7 +99,7 @@ Partial Public Class RadniNalogServisaForm
 
                     ' A "no" answer clears the code and cancels validation, so focus stays in the
                     ' field.
-                    If gYesNo = 0 Then
+                    If gYesNo = ENUM_YES_NO.NO Then
                         mySender.EditValue = String.Empty
                         lbnNaziv.Text = String.Empty
                         e.Cancel = True
@@ -465,7 +465,7 @@ Partial Public Class RadniNalogServisaForm
 
     Private Sub cm_kopiranje_Click(sender As Object, e As EventArgs) Handles cm_kopiranje.Click
         ' Copying needs a focused data row, online mode, and permission to add headers.
-        If GVZag.FocusedRowHandle < 0 OrElse gOnlineOffLine = 0 OrElse btnNovoZaglavlje.Enabled = False Then Return
+        If GVZag.FocusedRowHandle < 0 OrElse gOnlineOffLine = OnlineOffLine.OffLine OrElse btnNovoZaglavlje.Enabled = False Then Return
 
         ' Rights below 2 may not copy a document.
         If trenutnoPravo < 2 Then
@@ -514,7 +514,7 @@ Partial Public Class RadniNalogServisaForm
             ' NewInt supplies a provisional id. The saved header's id returned by SnimiZagSync
             ' replaces it and is written back into clZag.
             zagid = NewInt()
-            If gOnlineOffLine = 1 Then
+            If gOnlineOffLine = OnlineOffLine.OnLine Then
                 Dim clasAsync As classRMSnimiZagAsync = New classRMSnimiZagAsync(True, clZag, "", "")
                 clasAsync.iTip = 0
                 clasAsync.pomocniDT = Nothing

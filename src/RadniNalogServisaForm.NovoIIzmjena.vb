@@ -107,7 +107,7 @@ Partial Public Class RadniNalogServisaForm
             If tajnoKlikanje Then
                 ShowYesNo(LR(3322), "", "lorneTra EDI")
                 ' gYesNo is set by ShowYesNo, and 0 means the user declined.
-                If gYesNo = 0 Then
+                If gYesNo = ENUM_YES_NO.NO Then
                     Exit Sub
                 End If
                 If trenutnoPravo = 3 Or trenutnoPravo = 5 Then
@@ -133,7 +133,7 @@ Partial Public Class RadniNalogServisaForm
                     Exit Sub
                 End If
                 ShowYesNo(LR(3322), "", "lorneTra EDI")
-                If gYesNo = 0 Then
+                If gYesNo = ENUM_YES_NO.NO Then
                     Exit Sub
                 End If
                 If trenutnoPravo = 3 Or trenutnoPravo = 5 Then
@@ -191,7 +191,7 @@ Partial Public Class RadniNalogServisaForm
                 Exit Sub
             End If
             ShowYesNo(LR(3322), "", "lorneTra EDI")
-            If gYesNo = 0 Then
+            If gYesNo = ENUM_YES_NO.NO Then
                 Exit Sub
             End If
             If trenutnoPravo = 3 Or trenutnoPravo = 5 Then
@@ -350,7 +350,7 @@ Partial Public Class RadniNalogServisaForm
                 Exit Sub
             End If
 
-            If gYesNo = 0 Then
+            If gYesNo = ENUM_YES_NO.NO Then
                 Exit Sub
             End If
 
@@ -440,7 +440,7 @@ Partial Public Class RadniNalogServisaForm
                 Exit Sub
             End If
 
-            If gYesNo = 0 Then
+            If gYesNo = ENUM_YES_NO.NO Then
                 Exit Sub
             End If
 

@@ -242,7 +242,7 @@ Partial Public Class RadniNalogServisaForm
 
         ' Years are only fetched when gOnlineOffLine is 1, on a background thread; until then the
         ' list holds only the journal row.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim clCboGodine As New classRMZag
 
             clCboGodine.ClientForm = Me

@@ -283,7 +283,7 @@ Partial Public Class RealUgovoriForm
 
         ShowYesNo(LR(1469, -1), "", LR(21, -1), False)
         ' gYesNo = 0 means the user answered No.
-        If gYesNo = 0 Then Return
+        If gYesNo = ENUM_YES_NO.NO Then Return
         myRowIndex = 0
         If brisiID <> 0 Then
             myRowIndex = GView.FocusedRowHandle

@@ -408,7 +408,7 @@ Partial Public Class ReversiForm
     End Sub
     Private Sub btnKnjizi_Click(sender As Object, e As EventArgs) Handles btnKnjizi.Click
         ' Posting needs gOnlineOffLine = 1.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             ' The invalid and auto-filter rows have no header ID to post.
             If Not (GVZag.FocusedRowHandle = GridControl.InvalidRowHandle Or GVZag.FocusedRowHandle = GridControl.AutoFilterRowHandle) Then
                 Dim i As Integer

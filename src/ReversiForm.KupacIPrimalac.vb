@@ -239,7 +239,7 @@ Partial Public Class ReversiForm
     ''' </summary>
     Private Sub KopiranjeDokumentaServis()
         If GVZag.FocusedRowHandle >= 0 Then
-            If gOnlineOffLine <> 0 Then
+            If gOnlineOffLine <> OnlineOffLine.OffLine Then
                 Dim sConn As String = String.Empty
                 LoadZaglavlje()
                 deDatum.EditValue = FMDT(Now, DateFormat.ShortDate)

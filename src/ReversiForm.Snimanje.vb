@@ -302,7 +302,7 @@ Partial Public Class ReversiForm
             End If
             Return False
         End If
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             'imamo posla
             If zagId < 0 Then
                 zagId = GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colREZ_ID)

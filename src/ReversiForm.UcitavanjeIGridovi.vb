@@ -317,7 +317,7 @@ Partial Public Class ReversiForm
 
         ' In online mode the years come from a background thread and are merged into xDTGodine
         ' later. Until then only the journal row is offered.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim Godine As New classRMRevZag
             Godine.CallClientCallback = AddressOf DisplayDataGodine
             GodineThread = New System.Threading.Thread(AddressOf Godine.PopulateCBOGodina)

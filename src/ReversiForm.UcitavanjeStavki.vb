@@ -401,7 +401,7 @@ Partial Public Class ReversiForm
             ElseIf (GVZag.FocusedRowHandle = Integer.MinValue Or GVZag.FocusedRowHandle = GridControl.AutoFilterRowHandle) Then
             Else
                 ' Deleting is blocked while offline.
-                If gOnlineOffLine = 0 Then OpcijaNijeDostupnaUOffLine() : Exit Sub
+                If gOnlineOffLine = OnlineOffLine.OffLine Then OpcijaNijeDostupnaUOffLine() : Exit Sub
 
                 Dim i As Integer = 0
                 Dim ids As String = ""
@@ -477,7 +477,7 @@ Partial Public Class ReversiForm
             ElseIf (GVZag.FocusedRowHandle = Integer.MinValue Or GVZag.FocusedRowHandle = GridControl.AutoFilterRowHandle) Then
             ElseIf (GVSta.FocusedRowHandle = Integer.MinValue Or GVSta.FocusedRowHandle = GridControl.AutoFilterRowHandle) Then
             Else
-                If gOnlineOffLine = 0 Then OpcijaNijeDostupnaUOffLine() : Exit Sub
+                If gOnlineOffLine = OnlineOffLine.OffLine Then OpcijaNijeDostupnaUOffLine() : Exit Sub
 
                 Dim i As Integer = 0
                 Dim ids As String = ""

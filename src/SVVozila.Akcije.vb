@@ -239,7 +239,7 @@ Partial Public Class SVVozila
     End Sub
 
     Private Sub Brisi()
-        If gOnlineOffLine = 0 Then Exit Sub
+        If gOnlineOffLine = OnlineOffLine.OffLine Then Exit Sub
         Dim mySifra As Integer = 0
         Dim myResult As String = ""
         ' With no focused row, or a value that cannot be converted, the ID falls back to 0, which
@@ -253,7 +253,7 @@ Partial Public Class SVVozila
 
         ShowYesNo(LR(2362, -1) & " " & GView.GetFocusedRowCellValue(colAUT_SASIJA) & "?", "", LR(21, -1), False)
         ' 0 means the user answered No.
-        If gYesNo = 0 Then Exit Sub
+        If gYesNo = ENUM_YES_NO.NO Then Exit Sub
 
         myResult = classServisiVozila.Vozila_Brisi(mySifra)
         ' An empty string means the delete succeeded. Any other text is shown, and the grid is
@@ -373,7 +373,7 @@ Partial Public Class SVVozila
     End Sub
 
     Private Sub Izmjeni()
-        If gOnlineOffLine = 0 Then Exit Sub
+        If gOnlineOffLine = OnlineOffLine.OffLine Then Exit Sub
         Dim mySifra As Integer = 0
         Dim myDs As DataSet
         Dim myKubikaza As Decimal = 0

@@ -158,7 +158,7 @@ Partial Public Class SVVozila
             btnBrisi.Enabled = True
             btnPrintaj.Enabled = True
         End If
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             btnIzmjeni.Enabled = False
             btnBrisi.Enabled = False
             ' Nothing in this method turns btnNovi back on.

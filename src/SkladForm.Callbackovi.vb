@@ -181,7 +181,7 @@ Partial Public Class SkladForm
     Private Sub btnAkcijskiKuponi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAkcijskiKuponi.Click
         ' A value of 1 means online. The promotions form opens as a non-modal MDI child for this
         ' warehouse.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim frm As New SkladAkcijeForm
             frm.MdiParent = Me.MdiParent
             frm.mySkladiste = Me.myID

@@ -246,7 +246,7 @@ Partial Public Class SkladForm
         If GView.FocusedRowHandle < 0 Then Return
         Dim id As Short = CShort(GView.GetFocusedRowCellValue(colSKL_ID))
         ShowYesNo(LR(2362, -1) & " " & id & " - " & NullToPrazno(GView.GetFocusedRowCellValue(colSKL_NAZIV)), "", LR(21, -1), False)
-        If gYesNo <> 1 Then Return
+        If gYesNo <> ENUM_YES_NO.YES Then Return
         If classSklad.Brisi(id) Then GControl.DataSource = classSklad.PopulateGridSklad(False, CByte(VrstaSkladista))
     End Sub
 

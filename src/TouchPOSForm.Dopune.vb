@@ -372,7 +372,7 @@ Partial Public Class TouchPOSForm
     ''' classLoadImage fetches the plain one); each article's is fetched once, and none offline.
     ''' </summary>
     Private Sub CView_CustomUnboundColumnData(sender As Object, e As DevExpress.XtraGrid.Views.Base.CustomColumnDataEventArgs) Handles CView.CustomUnboundColumnData
-        If Not e.IsGetData OrElse e.Column IsNot colImage OrElse gOnlineOffLine <> 1 Then Exit Sub
+        If Not e.IsGetData OrElse e.Column IsNot colImage OrElse gOnlineOffLine <> OnlineOffLine.OnLine Then Exit Sub
         Dim Sifra As String = NullToPrazno(CType(GCArtikli.DataSource, DataView)(e.ListSourceRowIndex)("ART_SIFRA"))
         If Not slikeArtikala.ContainsKey(Sifra) Then
             Dim slika As Image = Nothing

@@ -68,7 +68,7 @@ Partial Public Class TouchPOSForm
         bRazmjenaUToku = True
 
         ' Only the value 1 counts as online.
-        If gOnlineOffLine <> 1 Then
+        If gOnlineOffLine <> OnlineOffLine.OnLine Then
             If saPorukomZaOffline = True Then
                 OpcijaNijeDostupnaUOffLine()
 

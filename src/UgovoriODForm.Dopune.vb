@@ -221,7 +221,7 @@ Partial Public Class UgovoriODForm
         Dim niz As String = SelektovaniUgovori()
         If niz = "" Then Return
         ShowYesNo(LR(2362) & " " & niz, "", LR(21), False)
-        If gYesNo = 0 Then Return
+        If gYesNo = ENUM_YES_NO.NO Then Return
         If Pozovi(Prijavi(New SolreRel.SolreRelClient, "SolreRel"), Function(ws)
                                                                      Dim poruka As String = String.Empty
                                                                      ws.UgovoriOD_Brisi(gFirmaGUID, niz, poruka)

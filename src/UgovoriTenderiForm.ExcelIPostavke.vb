@@ -82,7 +82,7 @@ Partial Public Class UgovoriTenderiForm
                 If IsChanged Then
                     ShowYesNo(LR(1502, -1), LR(1503, -1), LR(21, -1), False)
                     ' The user answered no, so the code is cleared and focus stays in the field.
-                    If gYesNo = 0 Then
+                    If gYesNo = ENUM_YES_NO.NO Then
                         edt.EditValue = String.Empty
                         lbnNaziv.Text = String.Empty
                         e.Cancel = True

@@ -399,7 +399,7 @@ Partial Public Class UgovoriTenderiForm
                                 & " - " & GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colUG_NASLOV)
 
         ShowYesNo(LR(2362), myPitanje, LR(21), False)
-        If gYesNo = 0 Then Exit Sub
+        If gYesNo = ENUM_YES_NO.NO Then Exit Sub
 
         Dim myIndexRow As Integer
         Dim DaLiJeIzBusinessRazvoja As Boolean = False
@@ -455,7 +455,7 @@ Partial Public Class UgovoriTenderiForm
 
 
         ' gYesNo is set by ShowYesNo. A value of 0 means the user declined.
-        If gYesNo = 0 Then Exit Sub
+        If gYesNo = ENUM_YES_NO.NO Then Exit Sub
 
         staid = GVSta.GetFocusedRowCellValue(colUGS_ID)
         myFasRowIndex = GVSta.FocusedRowHandle

@@ -91,7 +91,7 @@ Partial Public Class UlazneFaktureForm
 
         ' Years are fetched on a background thread only when online. They arrive through
         ' DisplayDataGodine.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             'start Async dohvata godina
             Dim xRMZ As New classRMZag
             xRMZ.ClientForm = Me
@@ -310,7 +310,7 @@ Partial Public Class UlazneFaktureForm
         Dim msgErr As String = ""
         ShowYesNo(LR(2362, -1) & " " & myID & " - " & GView.GetRowCellValue(GView.FocusedRowHandle, colRMZ_DOKPRATECI), "", LR(21, -1), False)
         ' A gYesNo of 0 means the user declined.
-        If gYesNo = 0 Then Exit Sub
+        If gYesNo = ENUM_YES_NO.NO Then Exit Sub
         myRowIndex = GView.FocusedRowHandle
         Dim _CLD As New LineWin.CloudGK.CloudGKClient
         _CLD.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
@@ -340,7 +340,7 @@ Partial Public Class UlazneFaktureForm
 
     'Upitnici obrada
     Private Sub Knjizi()
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             WarningMessage(LR(2746, -1))
             Exit Sub
         End If

@@ -144,13 +144,13 @@ Partial Public Class UlazneFaktureForm
         If intKontrola < 0 Then
             ShowYesNo(LR(3253, -1), LR(2154, -1), LR(21, -1), False)
             ' Answering No returns to the invoice number so it can be corrected.
-            If gYesNo = 0 Then
+            If gYesNo = ENUM_YES_NO.NO Then
                 txtBrojRacuna.Focus()
                 Return
             End If
         ElseIf intKontrola > 0 Then
             ShowYesNo(LR(3253, -1), LR(2154, -1), LR(21, -1), False)
-            If gYesNo = 0 Then
+            If gYesNo = ENUM_YES_NO.NO Then
                 txtBrojRacuna.Focus()
                 Return
             End If
@@ -264,7 +264,7 @@ Partial Public Class UlazneFaktureForm
 
         ' Lines are written to the grid only when gOnlineOffLine is 1; otherwise the editors are
         ' cleared and nothing is stored.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             If GCSta.DataSource Is Nothing Then
                 PripremiGridStavki()
                 GCSta.DataSource = dtSta
@@ -518,7 +518,7 @@ Partial Public Class UlazneFaktureForm
             ceKolicina.EditValue = 1D
             ceIznosTroska.EditValue = 0D
 
-            If gOnlineOffLine = 1 Then
+            If gOnlineOffLine = OnlineOffLine.OnLine Then
                 If GCSta.DataSource Is Nothing Then
                     PripremiGridStavki()
                     GCSta.DataSource = dtSta

@@ -168,7 +168,7 @@ Partial Public Class UlazneFaktureForm
         End If
 
         ' Offline mode comes last so it overrides every earlier enable.
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
 
             Me.btnIzmjeni.Enabled = False
             Me.btnBrisi.Enabled = False

@@ -93,7 +93,7 @@ Partial Public Class VirmaniForm
             btnPrintaj.Enabled = True
         End If
         'Filijale da pregledavaju sve ali ne mogu ništa dati da izmjene
-        If (GetUser.UserRights(gFirmaGUID).Sifrarnici = 1) Or gOnlineOffLine = 0 Then
+        If (GetUser.UserRights(gFirmaGUID).Sifrarnici = 1) Or gOnlineOffLine = OnlineOffLine.OffLine Then
             btnIzmjeni.Enabled = False
             btnBrisi.Enabled = False
             btnNovi.Enabled = False

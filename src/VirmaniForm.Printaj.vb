@@ -182,7 +182,7 @@ Partial Public Class VirmaniForm
                 End If
 
                 ShowYesNo(poruka, "", "lorneTra EDI", False)
-                If gYesNo <> 0 Then
+                If gYesNo <> ENUM_YES_NO.NO Then
                     If isGrupa Then
                         If myBrisiID <> Nothing AndAlso classVirmani.BrisiGrupuPoTipu(CShort(grupaTip)) Then
                             ' Children are deleted from the last to the first so that the child

@@ -153,7 +153,7 @@ Partial Public Class VolonteriForm
             Dim RedniBroj As Integer = GVZag.FocusedRowHandle
             ShowYesNo(LR(2362) + " " + GVZag.GetFocusedRowCellValue(colVZ_GODINA).ToString + " - " + GVZag.GetFocusedRowCellValue(colMJESEC).ToString, , "lorneTra EDI")
 
-            If gYesNo <> 0 Then
+            If gYesNo <> ENUM_YES_NO.NO Then
                 ' The grid row is removed only after the delete call returns, so an exception from
                 ' it leaves the grid unchanged.
                 classVOL.BrisiZAG(nRedniBroj)
@@ -192,7 +192,7 @@ Partial Public Class VolonteriForm
             Dim RedniBroj As Integer = GVSta.FocusedRowHandle
 
             ShowYesNo(LR(2362) + " " + GVSta.GetFocusedRowCellValue(colRADNIK).ToString, , "lorneTra EDI")
-            If gYesNo <> 0 Then
+            If gYesNo <> ENUM_YES_NO.NO Then
                 classVOL.BrisiSTA(nRedniBroj)
                 GVSta.DeleteRow(RedniBroj)
                 GVSta.ClearSelection()

@@ -549,7 +549,7 @@ Partial Public Class classArtikal
             End If
         End If
 
-        If cacheArtikli_Tip = 0 Or gOnlineOffLine = 0 Then
+        If cacheArtikli_Tip = 0 Or gOnlineOffLine = OnlineOffLine.OffLine Then
             cacheArtikli_Tip = 1
             cacheArtikli = ReadCacheXML("tblArtikli")
             If cacheArtikli IsNot Nothing Then
@@ -560,7 +560,7 @@ Partial Public Class classArtikal
             End If
         End If
 
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             cacheArtikli_Constructed = True
             Exit Sub
         End If
@@ -697,7 +697,7 @@ Partial Public Class classArtikal
             End If
         End If
 
-        If cacheArtikalBarkodovi_Tip = 0 Or gOnlineOffLine = 0 Then
+        If cacheArtikalBarkodovi_Tip = 0 Or gOnlineOffLine = OnlineOffLine.OffLine Then
             cacheArtikalBarkodovi_Tip = 1
             cacheArtikalBarkodovi = ReadCacheXML("tblArtikalBarKodovi")
             If cacheArtikalBarkodovi IsNot Nothing Then
@@ -708,7 +708,7 @@ Partial Public Class classArtikal
             End If
         End If
 
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             cacheArtikalBarkodovi_Constructed = True
             Exit Sub
         End If

@@ -567,7 +567,7 @@ Partial Public Class classCjenovnik
 
         ' In offline mode whatever the file gave is accepted as the cache and no server call is
         ' made.
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             cacheSkladCijene_Constructed = True
             Exit Sub
         End If
@@ -634,7 +634,7 @@ Partial Public Class classCjenovnik
 
         ' Going offline during the call leaves the cache untouched, but it is still marked as
         ' built.
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             cacheSkladCijene_Constructed = True
             Exit Sub
         End If

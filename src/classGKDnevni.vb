@@ -179,7 +179,7 @@ Partial Public Class classGKDnevni
             End If
         End If
 
-        If cacheSchema_Tip = 0 Or gOnlineOffLine = 0 Then
+        If cacheSchema_Tip = 0 Or gOnlineOffLine = OnlineOffLine.OffLine Then
             cacheSchema_Tip = 1
             cacheSchema = ReadCacheXML("tblSheme")
             If cacheSchema IsNot Nothing Then
@@ -190,7 +190,7 @@ Partial Public Class classGKDnevni
             End If
         End If
 
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             cacheSchema_Constructed = True
             Exit Sub
         End If

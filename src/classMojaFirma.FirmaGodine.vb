@@ -21,7 +21,7 @@ Partial Public Class classMojaFirma
     ''' </summary>
     Private Shared Function UcitajGodine() As colFirmaGodine
         Dim godine As New colFirmaGodine
-        If gOnlineOffLine <> 1 Then Return godine
+        If gOnlineOffLine <> OnlineOffLine.OnLine Then Return godine
         Dim ds As DataSet = Nothing
         Dim client As New CloudGK.CloudGKClient
         client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik

@@ -17,7 +17,7 @@ Partial Public Class classPOSKasa
         Dim DS As New DataSet("CitavaSmjena")
         Dim sMsg As String = ""
 
-        If (gOnlineOffLine = 1) Then
+        If (gOnlineOffLine = OnlineOffLine.OnLine) Then
             Dim RM As New CloudRMServisi.CloudRMServisiClient
             Dim RM_Succes As Boolean = False
             RM.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
@@ -167,7 +167,7 @@ Partial Public Class classPOSKasa
 
     Friend Shared Sub POS_KrajSmjene(ByVal Prodavnica As Short, ByVal Kasa As Short, ByVal SmjenanaNivouProdavnice As Short)
 
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim RM As New CloudRMServisi.CloudRMServisiClient
             RM.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
             RM.ClientCredentials.UserName.Password = gAutoLoginPassword
@@ -192,7 +192,7 @@ Partial Public Class classPOSKasa
     Friend Shared Sub POS_PresjekUradjenBezZakljucenjaSMjene(ByVal Prodavnica As Short, ByVal Kasa As Short)
 
         ' Offline mode does nothing, and the caller gets no warning.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim RM As New CloudRMPOS.CloudRMPOSClient
             RM.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
             RM.ClientCredentials.UserName.Password = gAutoLoginPassword
@@ -262,7 +262,7 @@ Partial Public Class classPOSKasa
         Dim newID As Integer = 0
 
         ' In offline mode nothing is saved, and an empty message is returned.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
 
             Dim RM As New CloudRMServisi.CloudRMServisiClient
             Dim RM_Succes As Boolean = False

@@ -33,7 +33,7 @@ Partial Public Class classPOSKasa
     Friend Shared Function UcitajRacun_ZING(ByVal RMZID As Integer) As DataTable
         Dim xDS As New DataSet("Racun")
 
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim client As New CloudRMPOSRazmjena.CloudRMPOSRazmjenaClient
 
             client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
@@ -294,7 +294,7 @@ Partial Public Class classPOSKasa
     ''' must be assigned before this or RaspolozivostArtiklaAsync is called.
     ''' </summary>
     Friend Sub MaksimalniDugPartneraAsync(ByVal ZaPartnera As String, ByVal MaksDug As Decimal, ByVal tipDuga As Int16, ByVal NaDan As Date, ByVal maxDugVrijediOd As Date)
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim client As New CloudRMServisi3.CloudRMServisi3Client
 
             client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
@@ -343,7 +343,7 @@ Partial Public Class classPOSKasa
         Dim Raspolozivo As Decimal
         Raspolozivo = 0
 
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim client As New CloudRMServisi3.CloudRMServisi3Client
 
             client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
@@ -364,7 +364,7 @@ Partial Public Class classPOSKasa
 
 
     Friend Sub RaspolozivostArtiklaAsync(ByVal Artikal As String, ByVal uProdavnici As Int16)
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim client As New CloudRMServisi3.CloudRMServisi3Client
 
             client.ClientCredentials.UserName.UserName = gAutoLoginKorisnik

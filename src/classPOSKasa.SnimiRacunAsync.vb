@@ -109,7 +109,7 @@ Partial Public Class classPOSKasa
             .P45_RMZ_ISPORUKA_BROJ = 0
         End With
 
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
 
             ' In online mode the header is saved first because the id it returns replaces zagID,
             ' which the items and the final callback then use. In offline mode zagID keeps the

@@ -161,7 +161,7 @@ Partial Public Class classPOSKasa
                 Return intRMZ_ID
             End If
 
-            If gOnlineOffLine = 1 Then
+            If gOnlineOffLine = OnlineOffLine.OnLine Then
                 Dim oRMSnimi As New classRMSnimiZagAsync(True, oRMZag, iskoristeniVaucer, LyonessCardID)
 
 

@@ -245,7 +245,7 @@ Partial Public Class classPOSKasa
     ''' </summary>
     Friend Shared Function POS_Smjena(ByVal Prodavnica As Int16, ByVal Kasa As Int16, ByVal SmjenaNaNivouProdavnice As Int16) As DataSet
         Dim ds As New DataSet("Smjene")
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim bl As New CloudRMServisi.CloudRMServisiClient
             Dim bClose As Boolean = False
             bl.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
@@ -339,7 +339,7 @@ Partial Public Class classPOSKasa
     ''' </summary>
     Friend Shared Function POS_PrometSmjene_DOS(ByVal Zbirno0_PoRacunima1 As Int16, ByVal Prodavnica As Int16, ByVal Kasa As Int16, ByVal Smjena As Integer) As DataSet
         Dim ds As New DataSet("CitavaSmjena")
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim bl As New CloudRMServisi.CloudRMServisiClient
             Dim bClose As Boolean = False
             bl.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
@@ -415,7 +415,7 @@ Partial Public Class classPOSKasa
     ''' </summary>
     Friend Shared Function POS_PrometSmjene(ByVal Prodavnica As Int16, ByVal Kasa As Int16, ByVal Smjena As Integer) As Decimal
         Dim iProemt As Decimal = 0.0
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim bl As New CloudRMServisi.CloudRMServisiClient
             Dim bClose As Boolean = False
             bl.ClientCredentials.UserName.UserName = gAutoLoginKorisnik

@@ -29,7 +29,7 @@ Partial Public Class classPolitike
                 cachePolitike_Tip = 2
             End If
         End If
-        If gOnlineOffLine = 0 Then
+        If gOnlineOffLine = OnlineOffLine.OffLine Then
             cachePolitike_Constructed = True
             Exit Sub
         End If

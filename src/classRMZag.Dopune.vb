@@ -38,7 +38,7 @@ Partial Public Class classRMZag
     ''' <summary>The number the next invoice of the warehouse and kind gets in that year ("000001" when offline or on error).</summary>
     Friend Function DajMiNoviBrojFakture(ByVal Skladiste As Short, ByVal Godina As Short, ByVal VD As Short, Optional ByVal isFU As Boolean = False, Optional ByVal RRPrefix As String = "") As String
         Dim rez1 As String = "000001"
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim wSVC As CloudRM.CloudRMClient = KlijentRM()
             Try
                 rez1 = wSVC.DajMiNoviBrojFakture(gFirmaGUID, Skladiste, Godina, VD, isFU, RRPrefix)
@@ -54,7 +54,7 @@ Partial Public Class classRMZag
     ''' <summary>The number the next document of the warehouse and kind gets in that year ("000001" when offline or on error).</summary>
     Friend Function DajMiNoviBrojDokumenta(ByVal Skladiste As Short, ByVal Godina As Short, ByVal VD As Short) As String
         Dim rez1 As String = "000001"
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim wSVC As CloudRM.CloudRMClient = KlijentRM()
             Try
                 rez1 = wSVC.DajMiNoviBrojDokumenta(gFirmaGUID, Skladiste, Godina, VD)
@@ -451,7 +451,7 @@ Partial Public Class classRMZag
     ''' <summary>The number the next document of kind VD gets in that year, for kinds kept outside warehouses ("000001" when offline or on error).</summary>
     Friend Function DajMiNoviBrojDokumentaBezSkladista(ByVal Godina As Short, ByVal VD As Short) As String
         Dim rez1 As String = "000001"
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim wSVC As CloudRM.CloudRMClient = KlijentRM()
             Try
                 rez1 = wSVC.DajMiNoviBrojDokumentaNarudzbaDob(gFirmaGUID, Godina, VD)

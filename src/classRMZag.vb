@@ -856,7 +856,7 @@ Partial Public Class classRMZag
         ' throws. An empty string means no document number was obtained.
         Dim rez1 As String = String.Empty
 
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             ' Get Service reference
             Dim wSVC As New CloudRM.CloudRMClient
             Dim success As Boolean = False
@@ -898,7 +898,7 @@ Partial Public Class classRMZag
 
         ' The service is called only when gOnlineOffLine = 1. Any other value skips straight to
         ' CallClient with the empty defaults.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             Dim wSVC As New CloudRM.CloudRMClient
             Dim success = False
             wSVC.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
@@ -942,7 +942,7 @@ Partial Public Class classRMZag
         ' Only the first table of the returned DataSet is used.
         Dim ds As New DataSet("zaTendere")
         ' When offline this stays an empty DataSet with no tables, so the method returns Nothing.
-        If gOnlineOffLine = 1 Then
+        If gOnlineOffLine = OnlineOffLine.OnLine Then
             ' Get Service reference
             Dim wSVC As New CloudRM.CloudRMClient
             Dim success As Boolean = False
