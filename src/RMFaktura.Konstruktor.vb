@@ -770,10 +770,10 @@ Partial Public Class RMFaktura
             If isFU Then
                 ' The band height is the configured value × 3.937 minus 40, clamped at 0. Example:
                 ' 30 gives 78.11.
-                VisinaHLF = (GetFirma.VisinaHeader * 3.937D) - 40
+                VisinaHLF = (GetFirma.VisinaHeader * KOEFREPORTS) - 40
                 If VisinaHLF < 0 Then VisinaHLF = 0
                 GHLogo.HeightF = VisinaHLF
-                VisinaHLF = (GetFirma.VisinaFooter * 3.937D) - 40
+                VisinaHLF = (GetFirma.VisinaFooter * KOEFREPORTS) - 40
                 If VisinaHLF < 0 Then VisinaHLF = 0
                 PBBottom.HeightF = VisinaHLF
                 GFLogo.HeightF = VisinaHLF
@@ -783,22 +783,22 @@ Partial Public Class RMFaktura
                 ' has its own header; otherwise the company heights are used.
                 sklad = New classSklad(Konto)
                 If sklad.SKH_InUse Then
-                    VisinaHLF = (sklad.SKH_VisinaHeadera * 3.937D) - 40
+                    VisinaHLF = (sklad.SKH_VisinaHeadera * KOEFREPORTS) - 40
                     If VisinaHLF < 0 Then VisinaHLF = 0
                     GHLogo.HeightF = VisinaHLF
 
-                    VisinaHLF = (sklad.SKH_VisinaFootera * 3.937D) - 40
+                    VisinaHLF = (sklad.SKH_VisinaFootera * KOEFREPORTS) - 40
                     If VisinaHLF < 0 Then VisinaHLF = 0
 
                     GFLogo.HeightF = VisinaHLF
                     PBBottom.HeightF = VisinaHLF
                     Me.lblOvlastena2.Text = sklad.SKH_Direktor
                 Else
-                    VisinaHLF = (GetFirma.VisinaHeader * 3.937D) - 40
+                    VisinaHLF = (GetFirma.VisinaHeader * KOEFREPORTS) - 40
                     If VisinaHLF < 0 Then VisinaHLF = 0
                     GHLogo.HeightF = VisinaHLF
 
-                    VisinaHLF = (GetFirma.VisinaFooter * 3.937D) - 40
+                    VisinaHLF = (GetFirma.VisinaFooter * KOEFREPORTS) - 40
                     If VisinaHLF < 0 Then VisinaHLF = 0
 
                     GFLogo.HeightF = VisinaHLF

@@ -664,13 +664,13 @@ Partial Public Class RMFakturaJUR
 
                 ' Configured height times 3.937, less 40, clamped at 0. For example, 30 gives 30 *
                 ' 3.937 - 40 = 78.11. Anything below about 10.16 gives 0.
-                iVisina = ((CDec(GetFirma().VisinaHeader) * 3.937D) - 40)
+                iVisina = ((CDec(GetFirma().VisinaHeader) * KOEFREPORTS) - 40)
 
                 If iVisina < 0 Then iVisina = 0
 
                 GHLogo.HeightF = iVisina
 
-                iVisina = ((CDec(GetFirma().VisinaFooter) * 3.937D) - 40)
+                iVisina = ((CDec(GetFirma().VisinaFooter) * KOEFREPORTS) - 40)
 
                 If iVisina < 0 Then iVisina = 0
 
@@ -684,13 +684,13 @@ Partial Public Class RMFakturaJUR
                 ' A branch in use supplies its own heights. Otherwise the company heights apply.
                 If mySklad.SKH_InUse = True Then
 
-                    iVisina = ((CDec(mySklad.SKH_VisinaHeadera) * 3.937D) - 40)
+                    iVisina = ((CDec(mySklad.SKH_VisinaHeadera) * KOEFREPORTS) - 40)
 
                     If iVisina < 0 Then iVisina = 0
 
                     GHLogo.HeightF = iVisina
 
-                    iVisina = ((CDec(mySklad.SKH_VisinaFootera) * 3.937D) - 40)
+                    iVisina = ((CDec(mySklad.SKH_VisinaFootera) * KOEFREPORTS) - 40)
 
                     If iVisina < 0 Then iVisina = 0
 
@@ -698,13 +698,13 @@ Partial Public Class RMFakturaJUR
 
                     PBBottom.HeightF = iVisina
                 Else
-                    iVisina = ((CDec(GetFirma().VisinaHeader) * 3.937D) - 40)
+                    iVisina = ((CDec(GetFirma().VisinaHeader) * KOEFREPORTS) - 40)
 
                     If iVisina < 0 Then iVisina = 0
 
                     GHLogo.HeightF = iVisina
 
-                    iVisina = ((CDec(GetFirma().VisinaFooter) * 3.937D) - 40)
+                    iVisina = ((CDec(GetFirma().VisinaFooter) * KOEFREPORTS) - 40)
 
                     If iVisina < 0 Then iVisina = 0
 

@@ -376,12 +376,12 @@ Partial Public Class RMFakturaUCD
 
 
             If isFU Then
-                dV = (GetFirma().VisinaHeader * 3.937D) - 40
+                dV = (GetFirma().VisinaHeader * KOEFREPORTS) - 40
                 If dV < 0 Then
                     dV = 0
                 End If
                 Me.GHLogo.HeightF = Convert.ToSingle(dV)
-                dV = (GetFirma().VisinaFooter * 3.937D) - 40
+                dV = (GetFirma().VisinaFooter * KOEFREPORTS) - 40
                 If dV < 0 Then
                     dV = 0
                 End If
@@ -391,24 +391,24 @@ Partial Public Class RMFakturaUCD
                 mySklad = New classSklad(j)
 
                 If mySklad.SKH_InUse = True Then
-                    dV = (mySklad.SKH_VisinaHeadera * 3.937D) - 40
+                    dV = (mySklad.SKH_VisinaHeadera * KOEFREPORTS) - 40
                     If dV < 0 Then
                         dV = 0
                     End If
                     Me.GHLogo.HeightF = Convert.ToSingle(dV)
-                    dV = (mySklad.SKH_VisinaFootera * 3.937D) - 40
+                    dV = (mySklad.SKH_VisinaFootera * KOEFREPORTS) - 40
                     If dV < 0 Then
                         dV = 0
                     End If
                     Me.GFLogo.HeightF = Convert.ToSingle(dV)
                     Me.PBBottom.HeightF = Convert.ToSingle(dV)
                 Else
-                    dV = (GetFirma().VisinaHeader * 3.937D) - 40
+                    dV = (GetFirma().VisinaHeader * KOEFREPORTS) - 40
                     If dV < 0 Then
                         dV = 0
                     End If
                     Me.GHLogo.HeightF = Convert.ToSingle(dV)
-                    dV = (GetFirma().VisinaFooter * 3.937D) - 40
+                    dV = (GetFirma().VisinaFooter * KOEFREPORTS) - 40
                     If dV < 0 Then
                         dV = 0
                     End If

@@ -567,21 +567,21 @@ Partial Public Class RMFakturaZbirna
 
             Dim CLBR As New classSklad(idxMatPaketi)
             If CLBR.SKH_InUse Then
-                dVSH = (CLBR.SKH_VisinaHeadera * 3.937D) - 40
+                dVSH = (CLBR.SKH_VisinaHeadera * KOEFREPORTS) - 40
                 If dVSH < 0 Then dVSH = 0
                 GHLogo.HeightF = dVSH
 
-                dVSH = (CLBR.SKH_VisinaFootera * 3.937D) - 40
+                dVSH = (CLBR.SKH_VisinaFootera * KOEFREPORTS) - 40
                 If dVSH < 0 Then dVSH = 0
                 GFLogo.HeightF = dVSH
 
                 PBBottom.HeightF = dVSH
             Else
-                dVSH = (GetFirma.VisinaHeader * 3.937D) - 40
+                dVSH = (GetFirma.VisinaHeader * KOEFREPORTS) - 40
                 If dVSH < 0 Then dVSH = 0
                 GHLogo.HeightF = dVSH
 
-                dVSH = (GetFirma.VisinaFooter * 3.937D) - 40
+                dVSH = (GetFirma.VisinaFooter * KOEFREPORTS) - 40
                 If dVSH < 0 Then dVSH = 0
                 GFLogo.HeightF = dVSH
 

@@ -350,18 +350,18 @@ Partial Public Class RMNarudzbe
             If SK.SKH_InUse Then
                 ' Height = value × 3.937 − 40, floored at 0. For example, 30 gives 78.11, and any
                 ' value below about 10.16 gives 0.
-                HasVisinaGare = (SK.SKH_VisinaHeadera * 3.937D) - 40
+                HasVisinaGare = (SK.SKH_VisinaHeadera * KOEFREPORTS) - 40
                 If HasVisinaGare < 0 Then HasVisinaGare = 0
                 GHLogo.HeightF = HasVisinaGare
 
-                HasVisinaGare = (SK.SKH_VisinaFootera * 3.937D) - 40
+                HasVisinaGare = (SK.SKH_VisinaFootera * KOEFREPORTS) - 40
                 If HasVisinaGare < 0 Then HasVisinaGare = 0
                 GFLogo.HeightF = HasVisinaGare : PBBottom.HeightF = HasVisinaGare
             Else
-                HasVisinaGare = (GetFirma.VisinaHeader * 3.937D) - 40
+                HasVisinaGare = (GetFirma.VisinaHeader * KOEFREPORTS) - 40
                 If HasVisinaGare < 0 Then HasVisinaGare = 0
                 GHLogo.HeightF = HasVisinaGare
-                HasVisinaGare = (GetFirma.VisinaFooter * 3.937D) - 40
+                HasVisinaGare = (GetFirma.VisinaFooter * KOEFREPORTS) - 40
                 If HasVisinaGare < 0 Then HasVisinaGare = 0
                 GFLogo.HeightF = HasVisinaGare : PBBottom.HeightF = HasVisinaGare
             End If

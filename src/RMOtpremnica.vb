@@ -448,19 +448,19 @@ Public Class RMOtpremnica
                 ' hundredths-of-an-inch units (827 wide for A4). The 40 top margin is then
                 ' subtracted. For example, 50 gives 196.85 - 40 = 156.85, and results below zero
                 ' are clamped to 0.
-                VisinaHeadera = (CDec(sklad.SKH_VisinaHeadera) * 3.937D) - 40
+                VisinaHeadera = (CDec(sklad.SKH_VisinaHeadera) * KOEFREPORTS) - 40
                 If VisinaHeadera < 0 Then VisinaHeadera = 0
                 Me.GHLogo.HeightF = Convert.ToSingle(VisinaHeadera)  ' Vertikalni raspored 
 
-                VisinaHeadera = (CDec(sklad.SKH_VisinaFootera) * 3.937D) - 40
+                VisinaHeadera = (CDec(sklad.SKH_VisinaFootera) * KOEFREPORTS) - 40
                 If VisinaHeadera < 0 Then VisinaHeadera = 0
 
             Else
-                VisinaHeadera = (CDec(GetFirma.VisinaHeader) * 3.937D) - 40
+                VisinaHeadera = (CDec(GetFirma.VisinaHeader) * KOEFREPORTS) - 40
                 If VisinaHeadera < 0 Then VisinaHeadera = 0
                 Me.GHLogo.HeightF = Convert.ToSingle(VisinaHeadera)  ' Vertikalni raspored 
 
-                VisinaHeadera = (CDec(GetFirma.VisinaFooter) * 3.937D) - 40
+                VisinaHeadera = (CDec(GetFirma.VisinaFooter) * KOEFREPORTS) - 40
                 If VisinaHeadera < 0 Then VisinaHeadera = 0
             End If
             sklad.Dispose()

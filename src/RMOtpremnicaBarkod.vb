@@ -336,17 +336,17 @@ Public Class RMOtpremnicaBarkod
                         ' Converts millimetres to report units, which are hundredths of an inch (1
                         ' mm ≈ 3.937), then subtracts the 40-unit top margin. For example, 30 mm
                         ' gives 118.11 - 40 = 78.11. Negative results are clamped to 0.
-                        myTopFootPMM = kvm.SKH_VisinaHeadera * 3.937D - 40
+                        myTopFootPMM = kvm.SKH_VisinaHeadera * KOEFREPORTS - 40
                         If myTopFootPMM < 0 Then myTopFootPMM = 0
                         GHLogo.HeightF = myTopFootPMM
-                        myTopFootPMM = kvm.SKH_VisinaFootera * 3.937D - 40
+                        myTopFootPMM = kvm.SKH_VisinaFootera * KOEFREPORTS - 40
                         If myTopFootPMM < 0 Then myTopFootPMM = 0
 
                     Else
-                        myTopFootPMM = GetFirma.VisinaHeader * 3.937D - 40
+                        myTopFootPMM = GetFirma.VisinaHeader * KOEFREPORTS - 40
                         If myTopFootPMM < 0 Then myTopFootPMM = 0
                         GHLogo.HeightF = myTopFootPMM
-                        myTopFootPMM = GetFirma.VisinaFooter * 3.937D - 40
+                        myTopFootPMM = GetFirma.VisinaFooter * KOEFREPORTS - 40
                         If myTopFootPMM < 0 Then myTopFootPMM = 0
                     End If
                     kvm.Dispose()

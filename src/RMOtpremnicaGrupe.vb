@@ -382,16 +382,16 @@ Public Class RMOtpremnicaGrupe
                 ' Converts mm to report units at 3.937 per mm, minus the 40 top margin. For
                 ' example, 50 mm gives 196.85 - 40 = 156.85, and anything under about 10.2 mm
                 ' clamps to 0.
-                visinaBAND = (mySKL.SKH_VisinaHeadera * 3.937D) - 40
+                visinaBAND = (mySKL.SKH_VisinaHeadera * KOEFREPORTS) - 40
                 If visinaBAND < 0 Then visinaBAND = 0.0
                 GHLogo.HeightF = visinaBAND
-                visinaBAND = (mySKL.SKH_VisinaFootera * 3.937D) - 40
+                visinaBAND = (mySKL.SKH_VisinaFootera * KOEFREPORTS) - 40
                 If visinaBAND < 0 Then visinaBAND = 0.0
             Else
-                visinaBAND = (GetFirma.VisinaHeader * 3.937D) - 40
+                visinaBAND = (GetFirma.VisinaHeader * KOEFREPORTS) - 40
                 If visinaBAND < 0 Then visinaBAND = 0.0
                 GHLogo.HeightF = visinaBAND
-                visinaBAND = (GetFirma.VisinaFooter * 3.937D) - 40
+                visinaBAND = (GetFirma.VisinaFooter * KOEFREPORTS) - 40
                 If visinaBAND < 0 Then visinaBAND = 0.0
             End If
             mySKL.Dispose()
