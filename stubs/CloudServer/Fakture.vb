@@ -377,7 +377,7 @@ Partial Public Class Store
                 End SyncLock
                 Return New Dictionary(Of String, Object) From {{"", ""}}
             Case "Fakture_MobilniCitaci"
-                ' A handheld reader's lines (DTStavke: BARKOD, KOL), as a calculation takes them (Podforme5.vb): each barcode's
+                ' A handheld reader's lines (DTStavke: BARKOD, KOL), as a calculation takes them (PodformeKalkulacija.vb): each barcode's
                 ' article a line of the invoice going out at the warehouse's prices; the barcodes no article has are the answer.
                 Dim nema As New List(Of String)
                 SyncLock _lock
@@ -651,7 +651,7 @@ Partial Public Class Store
 
     ''' <summary>
     ''' A price list's labels (CloudRMServisi PrintLabele_Cjenovnik, the labels' reports of RMLabeleUpitnaForm): the rows of
-    ''' the chosen articles' labels as PrintReports_Labele gives them (Podforme7.vb), with the article's own columns (ART_),
+    ''' the chosen articles' labels as PrintReports_Labele gives them (PodformeCjenovnikaDobavljaca.vb), with the article's own columns (ART_),
     ''' its group's name and category, its country of origin (DRZAVA_PORJEKLA), the price list's description (SKC_OPIS) and
     ''' the cards of its importer (UV_: ART_UVOZNIK) and producer (PR_: ART_PROIZVID): name, street, ZIP, city, phone, fax,
     ''' e-mail and web. No document: RMZ_DATDOK, RMS_SERBR, DATUM_TRAJANJA empty.

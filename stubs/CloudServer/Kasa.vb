@@ -2,7 +2,7 @@
 ' the goods documents (family Robno, tblRMZag / tblRMSta as Roba.vb and RacunKase.vb keep them, a till's receipt with its
 ' till RMZ_POS_KASA, shift RMZ_POS_SMJENA and fiscal number RMZ_BF) and their payments (FaktSta), the ledger's lines
 ' (GKStavke), the code lists (Artikli, GrupeArtikala, Partneri, Gradovi), the loyalty club (GrupeKartica, Bodovi), the
-' fiscal devices' register (FiskalniRegistar, Ostalo2.vb) and the document manager's list (Dokumenti, Alati.vb).
+' fiscal devices' register (FiskalniRegistar, SefRegistarIPolog.vb) and the document manager's list (Dokumenti, Alati.vb).
 ' - The till: a shift's overview (CloudRMServisi POS_PregledSmjeneTouch), its turnover for a DOS printer
 '   (POS_PrometSmjene_DOS), a receipt reclaimed by its fiscal number (POS_ReklamiraniPrekoBF), a receipt's lines
 '   (CloudRMPOSRazmjena UcitajPOSRacun), an article's stock in the shop (CloudRMServisi3 RaspolozivostArtiklaZaPOS), what is
@@ -18,7 +18,7 @@
 '   article's documents (CloudSifrarnici2 Artikli_Doc_PopulateDG), the sync of the index with the files (SyncDocuments:
 '   here one kept list, nothing to sync).
 ' - The fiscal devices' count per partner and status (CloudAlati Fiskalizacija_BrojUredjaja) and a device's technical
-'   tickets (Fiskalizacija_PopulateGRID_Tehnicki: the CRM's kept tasks, CRMTask of Podforme8.vb, of its IBFU and partner).
+'   tickets (Fiskalizacija_PopulateGRID_Tehnicki: the CRM's kept tasks, CRMTask of PodformeCRMIRokova.vb, of its IBFU and partner).
 ' - The code lists' own export read back (CloudSifrarnici2 Import_Racuna_XML: the countries', cantons' and municipalities'
 '   rows, with their public revenues' accounts, into the kept Drzave, Kantoni, Gradovi by id).
 ' - The server's clock (CloudCommon GetSQLDate), a to-do's delete (CloudCommon ToDo_Snimi with iNacin 3) and the dashboard's
@@ -112,7 +112,7 @@ Partial Public Class Store
                 Next
                 Return New Dictionary(Of String, Object) From {{"", ""}}
             Case "Fiskalizacija_PopulateGRID_Tehnicki"
-                ' A fiscal device's technical tickets: the CRM's kept tasks (CRMTask, Podforme8.vb) of its IBFU as serial number
+                ' A fiscal device's technical tickets: the CRM's kept tasks (CRMTask, PodformeCRMIRokova.vb) of its IBFU as serial number
                 ' (CRM_SERBR, as the register's "new ticket" fills it) and of its partner, by date: the task's code (CRM_SIFRA),
                 ' its kind's name, the IBFU, the date and the note.
                 Dim t As New DataTable("Tehnicki")

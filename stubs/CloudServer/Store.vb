@@ -179,12 +179,12 @@ Partial Public Class Store
         Dim posta = Me.Posta(op, firma, ulaz) : If posta IsNot Nothing Then Return posta ' the reports' mail service (Posta.vb)
         Dim noviBroj = Me.NoviBroj(op, firma, ulaz) : If noviBroj IsNot Nothing Then Return noviBroj ' new documents' next numbers (Brojevi.vb)
         Dim sifrarnik = Me.Sifrarnici(op, firma, ulaz) : If sifrarnik IsNot Nothing Then Return sifrarnik ' the code lists' reads (Sifrarnici.vb)
-        Dim knjiga2 = Me.Knjiga2(op, firma, ulaz) : If knjiga2 IsNot Nothing Then Return knjiga2 ' more of the ledger's reports and actions (Knjiga2.vb)
+        Dim knjiga2 = Me.Knjiga2(op, firma, ulaz) : If knjiga2 IsNot Nothing Then Return knjiga2 ' more of the ledger's reports and actions (KnjigaProvjereIAkcije.vb)
         Dim virman = Me.Virmani(op, firma, ulaz) : If virman IsNot Nothing Then Return virman ' the payment orders' prints and actions (Virmani.vb)
         Dim faktura = Me.Fakture(op, firma, ulaz) : If faktura IsNot Nothing Then Return faktura ' the invoices' and orders' prints and actions (Fakture.vb)
-        Dim robno2 = Me.Robno2(op, firma, ulaz) : If robno2 IsNot Nothing Then Return robno2 ' the calculations', transfers' and prices' reports and actions (Robno2.vb)
+        Dim robno2 = Me.Robno2(op, firma, ulaz) : If robno2 IsNot Nothing Then Return robno2 ' the calculations', transfers' and prices' reports and actions (RobnoIzvjestajiIAkcije.vb)
         Dim kasa = Me.Kasa(op, firma, ulaz) : If kasa IsNot Nothing Then Return kasa ' the tills', CRM's and tools' lists and actions (Kasa.vb)
-        Dim hotel2 = Me.Hotel2(op, firma, ulaz) : If hotel2 IsNot Nothing Then Return hotel2 ' the hotel's, real estate's and travel orders' prints and lists (Hotel2.vb)
+        Dim hotel2 = Me.Hotel2(op, firma, ulaz) : If hotel2 IsNot Nothing Then Return hotel2 ' the hotel's, real estate's and travel orders' prints and lists (IspisiHotelaIUgovora.vb)
         Dim proizvodnja = Me.Proizvodnja(op, firma, ulaz) : If proizvodnja IsNot Nothing Then Return proizvodnja ' the production's and service's prints and actions (Proizvodnja.vb)
         ' The fixed assets' computed answers (journal jobs, inquiries, inventories) and the volunteers' items (Stalna.vb).
         Dim stalna = StalnaSredstva(op, firma, ulaz) : If stalna IsNot Nothing Then Return stalna
@@ -198,7 +198,7 @@ Partial Public Class Store
             Dim ss = SSDnevnik(op, firma, ulaz)
             If ss IsNot Nothing Then Return ss
         End If
-        Dim gk3 = Me.GK3(op, firma, ulaz) : If gk3 IsNot Nothing Then Return gk3 ' the VAT book's print with the electronic KUF/KIF's columns (GK3.vb)
+        Dim gk3 = Me.GK3(op, firma, ulaz) : If gk3 IsNot Nothing Then Return gk3 ' the VAT book's print with the electronic KUF/KIF's columns (ElektronskiKUFKIF.vb)
         ' The posting of invoices into the ledger, the VAT books and the VAT return (Knjizenje.vb).
         Dim knjizeno = Knjizenje(op, firma, ulaz)
         If knjizeno IsNot Nothing Then Return knjizeno
@@ -211,18 +211,18 @@ Partial Public Class Store
         Dim serijski = SerijskiBrojevi(op, firma, ulaz) : If serijski IsNot Nothing Then Return serijski ' a goods document's serial numbers (SerijskiBrojevi.vb)
         ' The consolidated supplier order made from the customer orders and the supplier order's proposing wizards (Narudzbe.vb).
         Dim zbirne = ZbirneNarudzbe(op, firma, ulaz) : If zbirne IsNot Nothing Then Return zbirne
-        Dim izvjestaj2 = Izvjestaji2(op, firma, ulaz) : If izvjestaj2 IsNot Nothing Then Return izvjestaj2 ' The posted orders' lines and the articles' sales (Izvjestaji2.vb).
+        Dim izvjestaj2 = Izvjestaji2(op, firma, ulaz) : If izvjestaj2 IsNot Nothing Then Return izvjestaj2 ' The posted orders' lines and the articles' sales (IzvjestajiNalogaIProdaje.vb).
         Dim nalogIspis = IspisRadnogNaloga(op, firma, ulaz) : If nalogIspis IsNot Nothing Then Return nalogIspis ' a work order's prints (RadniNalozi.vb)
         Dim sortirani = IspisListe(op, firma, ulaz) : If sortirani IsNot Nothing Then Return sortirani ' a document's lines in the encrypted sort sent: labels, levelling (IspisListe.vb)
         Dim podforma = Podforme(op, firma, ulaz) : If podforma IsNot Nothing Then Return podforma ' the documents' sub-dialogs (Podforme.vb)
-        Dim podforma3 = Podforme3(op, firma, ulaz) : If podforma3 IsNot Nothing Then Return podforma3 ' the payment orders' sub-dialogs (Podforme3.vb)
-        Dim podforma4 = Podforme4(op, firma, ulaz) : If podforma4 IsNot Nothing Then Return podforma4 ' sub-dialogs opened only from other screens (Podforme4.vb)
-        Dim podforma5 = Podforme5(op, firma, ulaz) : If podforma5 IsNot Nothing Then Return podforma5 ' the calculations' sub-dialogs (Podforme5.vb)
-        Dim podforma7 = Podforme7(op, firma, ulaz) : If podforma7 IsNot Nothing Then Return podforma7 ' the supplier price lists' own price list and min/max, a list's labels (Podforme7.vb)
-        Dim podforma8 = Podforme8(op, firma, ulaz) : If podforma8 IsNot Nothing Then Return podforma8 ' the FEFO book's global change and daily control, the dynamic plan (Podforme8.vb)
-        Dim podforma10 = Podforme10(op, firma, ulaz) : If podforma10 IsNot Nothing Then Return podforma10 ' the journal's cost split and reposting rules (Podforme10.vb)
+        Dim podforma3 = Podforme3(op, firma, ulaz) : If podforma3 IsNot Nothing Then Return podforma3 ' the payment orders' sub-dialogs (PodformeVirmanaIArtikala.vb)
+        Dim podforma4 = Podforme4(op, firma, ulaz) : If podforma4 IsNot Nothing Then Return podforma4 ' sub-dialogs opened only from other screens (PodformeHotela.vb)
+        Dim podforma5 = Podforme5(op, firma, ulaz) : If podforma5 IsNot Nothing Then Return podforma5 ' the calculations' sub-dialogs (PodformeKalkulacija.vb)
+        Dim podforma7 = Podforme7(op, firma, ulaz) : If podforma7 IsNot Nothing Then Return podforma7 ' the supplier price lists' own price list and min/max, a list's labels (PodformeCjenovnikaDobavljaca.vb)
+        Dim podforma8 = Podforme8(op, firma, ulaz) : If podforma8 IsNot Nothing Then Return podforma8 ' the FEFO book's global change and daily control, the dynamic plan (PodformeCRMIRokova.vb)
+        Dim podforma10 = Podforme10(op, firma, ulaz) : If podforma10 IsNot Nothing Then Return podforma10 ' the journal's cost split and reposting rules (PodformeDnevnika.vb)
         Dim nacini = PlacanjaFakture(op, firma, ulaz) : If nacini IsNot Nothing Then Return nacini ' an invoice's payment methods (PlacanjaFakture.vb)
-        Dim podforma6 = Podforme6(op, firma, ulaz) : If podforma6 IsNot Nothing Then Return podforma6 ' the wholesale invoice screen's sub-dialogs (Podforme6.vb)
+        Dim podforma6 = Podforme6(op, firma, ulaz) : If podforma6 IsNot Nothing Then Return podforma6 ' the wholesale invoice screen's sub-dialogs (PodformeFaktura.vb)
         ' The goods inquiries, worked out from the goods documents that Roba.vb keeps (Kartice.vb).
         Dim upit = RobniUpiti(op, firma, ulaz)
         If upit IsNot Nothing Then Return upit
@@ -248,10 +248,10 @@ Partial Public Class Store
         If pomocni IsNot Nothing Then Return pomocni
         Dim reversi = Revers(op, firma, ulaz)
         If reversi IsNot Nothing Then Return reversi
-        Dim ostalo2 = Me.Ostalo2(op, firma, ulaz) : If ostalo2 IsNot Nothing Then Return ostalo2 ' a hotel safe deposit's print (Ostalo2.vb)
-        ' The contracts for work's print data (BezMenija2.vb).
+        Dim ostalo2 = Me.Ostalo2(op, firma, ulaz) : If ostalo2 IsNot Nothing Then Return ostalo2 ' a hotel safe deposit's print (SefRegistarIPolog.vb)
+        ' The contracts for work's print data (IspisiBezMenija.vb).
         Dim ugovoriOD = IspisUgovoraOD(op, firma, ulaz) : If ugovoriOD IsNot Nothing Then Return ugovoriOD
-        Dim real2 = Me.Real2(op, firma, ulaz) : If real2 IsNot Nothing Then Return real2 ' the real estate's turnover and yearly charges, a contract's alerts, Eurostat amounts and documents (Real2.vb)
+        Dim real2 = Me.Real2(op, firma, ulaz) : If real2 IsNot Nothing Then Return real2 ' the real estate's turnover and yearly charges, a contract's alerts, Eurostat amounts and documents (RealPotrosnjaIUgovori.vb)
         ' The service's vehicles and work orders, the norms' look-ups, the lease contracts and their Eurostat entries (Servis.vb).
         Dim servisni = Servis(op, firma, ulaz)
         If servisni IsNot Nothing Then Return servisni
@@ -270,7 +270,7 @@ Partial Public Class Store
         End If
         ' The due documents, the compensations and the cessions, from the kept lines (Zatvaranja.vb).
         Dim zatvaranje = Zatvaranja(op, firma, ulaz) : If zatvaranje IsNot Nothing Then Return zatvaranje
-        Dim izvjestaj3 = Izvjestaji3(op, firma, ulaz) : If izvjestaj3 IsNot Nothing Then Return izvjestaj3 ' the closing report of partners' documents (Izvjestaji3.vb)
+        Dim izvjestaj3 = Izvjestaji3(op, firma, ulaz) : If izvjestaj3 IsNot Nothing Then Return izvjestaj3 ' the closing report of partners' documents (ZatvaranjeIOtplatniPlanovi.vb)
         ' The answers below come from the kept lines; while none are kept, these operations are answered as any other.
         Dim gk = If(op.Contract = "ICloudGK", Kept(firma, "GKStavke", False), Nothing)
         If gk IsNot Nothing AndAlso gk.Tables.Count > 0 AndAlso gk.Tables(0).Rows.Count > 0 Then

@@ -23,7 +23,7 @@
 ' - The partners' debt limits (CloudRMServisi3 Limiti_PopulateGrid: each limit with its partner's balance from the day it
 '   holds, as the till's MaksimalniDugPartnera_Preostalo, Kasa.vb) and the month's payroll for the SOX template
 '   (CloudAlati NOKIA_Payroll: the kept payroll lines of the year and month with their workers' cards and bases).
-' - The code lists (CloudSifrarnici, CloudSifrarnici2): a partner's new code (PromjenaSifre_Partneri, as Podforme3.vb gives
+' - The code lists (CloudSifrarnici, CloudSifrarnici2): a partner's new code (PromjenaSifre_Partneri, as PodformeVirmanaIArtikala.vb gives
 '   an article one: merged into an existing code the old partner goes); the sheets' imports (Partneri_ImportExcel_Novi by
 '   P_SIFRA, ObrJed_ImportExcel_Novi by OJ_ID: Nacin 0 adds the rows of new codes, 1 gives the rows kept the values sent,
 '   as the import dialog names its choices; ShemeKnjizenja_ImportExcel_Novi: each row a new scheme under the next SH_ID); the

@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports LineWin
 
 ' The electronic KUF/KIF (the general ledger's VAT group, gkElektroKUFKIF -> GKElektroKUFKIF) as the program runs it:
-' the book of the chosen month read from the VAT book's print (KUFKIF_Standard, stubs/CloudServer/GK3.vb) and its
+' the book of the chosen month read from the VAT book's print (KUFKIF_Standard, stubs/CloudServer/ElektronskiKUFKIF.vb) and its
 ' Print's preview of the rows it makes (eKUFReport).
 Public Class JobsGK3Tests
     Implements IDisposable

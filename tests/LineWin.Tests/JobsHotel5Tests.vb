@@ -4,7 +4,7 @@ Imports System.Windows.Forms
 Imports LineWin
 
 ' The prints and checks that the stand-in server now works out from what was kept (issues 43 and 44, the hotel's,
-' travel orders', production's and service's part: stubs/CloudServer/Hotel2.vb, Proizvodnja.vb): each job run through
+' travel orders', production's and service's part: stubs/CloudServer/IspisiHotelaIUgovora.vb, Proizvodnja.vb): each job run through
 ' its screen as a person runs it, its data saved through the program, the print read from its preview (its PDF) or the
 ' screen's own grid.
 Public Class JobsHotel5Tests

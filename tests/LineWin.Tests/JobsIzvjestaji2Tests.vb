@@ -5,7 +5,7 @@ Imports LineWin
 ' More goods reports of the VP, MP and PRO pages as the program runs them: a wholesale invoice is saved (and posted)
 ' through its own screens (JobsKnjizenjeTests' seed and helpers), or a receipt calculation and an invoice (JobsUpitiTests'
 ' seed and documents); the stand-in cloud server (stubs/CloudServer, in-process on 127.0.0.1) keeps them and works the
-' report out of them (Knjizenje.vb, Izvjestaji2.vb); the report's screen
+' report out of them (Knjizenje.vb, IzvjestajiNalogaIProdaje.vb); the report's screen
 ' is opened from the ribbon, once given a mistake its code checks, and its grid or its printed rows are read. The
 ' licence flag GL_PRO is set by the tests and put back.
 Public Class JobsIzvjestaji2Tests

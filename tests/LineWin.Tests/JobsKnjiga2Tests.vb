@@ -4,7 +4,7 @@ Imports System.Windows.Forms
 Imports LineWin
 
 ' The ledger's checks, actions and prints that the stand-in cloud server works out from the kept lines
-' (stubs/CloudServer/Knjiga2.vb), as the program runs them: an order's date changed from the entry screen, a supplier's
+' (stubs/CloudServer/KnjigaProvjereIAkcije.vb), as the program runs them: an order's date changed from the entry screen, a supplier's
 ' document posted twice, a journal line's sides swapped, the cash order's report, the business years' lock, the
 ' fixed-asset journal's years and take-back, the service invoices' take-back and the VAT book's D-PDV mark. The code lists are the posting tests' seed
 ' (JobsKnjizenjeTests.Podaci); the ledger lines are posted through the journal's own save or the program's screens.

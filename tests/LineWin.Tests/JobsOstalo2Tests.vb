@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports LineWin
 
 ' Leftovers of the forms and reports that no test ran: each opened from its host screen as a person opens it, the
-' program's own code doing the work against the stand-in cloud server (stubs/CloudServer, Ostalo2.vb answers).
+' program's own code doing the work against the stand-in cloud server (stubs/CloudServer, SefRegistarIPolog.vb answers).
 Public Class JobsOstalo2Tests
     Implements IDisposable
 

@@ -4,7 +4,7 @@ Imports LineWin
 
 ' The general ledger journal's sub-dialogs (GK "Unos podataka" -> GKDnevniForm): the reposting rules (its item
 ' btnPreknjizavanje -> GKPreknjizavanje) and the split of a line over the cost units (its context menu's
-' cm_RasporedTroskova -> GKRasporedTroskovaForm), against the stand-in cloud server (stubs/CloudServer, Podforme10.vb).
+' cm_RasporedTroskova -> GKRasporedTroskovaForm), against the stand-in cloud server (stubs/CloudServer, PodformeDnevnika.vb).
 Public Class JobsPodforme10Tests
     Implements IDisposable
 

@@ -379,7 +379,7 @@ Public Class JobsPodforme8Tests
     ' ALATI "Fiskalizacija" -> FiskalizacijaForm, a device's context menu "new technical ticket" -> CRMSingle (type
     ' products): the device's partner and IBFU are prefilled; without a note the warning, then saved with one; the CRM's
     ' tasks of the partner (CRMForm) list the ticket with the device's IBFU. The device row's ticket columns (TEH_*) stay
-    ' empty: their source is not told (Ostalo2.vb).
+    ' empty: their source is not told (SefRegistarIPolog.vb).
     <Fact>
     Public Sub FiscalDevicesTechnicalTicketIsACrmTaskOfItsPartner()
         CrmPodaci()

@@ -5,7 +5,7 @@ Imports LineWin
 ' The real estate's turnover and yearly charges (realIPPromet, realIPGodisnji) and a lease contract's alerts, Eurostat
 ' amounts and documents in its edit (realUgovori): started as JobsServisTests starts the REAL page (its seed, main window,
 ' property), the ribbon click of MainForm opens the screen, and the stand-in cloud server
-' (stubs/CloudServer: Servis.vb, Real2.vb) keeps and computes the answers.
+' (stubs/CloudServer: Servis.vb, RealPotrosnjaIUgovori.vb) keeps and computes the answers.
 Public Class JobsReal2Tests
     Implements IDisposable
 

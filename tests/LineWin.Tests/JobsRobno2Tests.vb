@@ -4,7 +4,7 @@ Imports System.Reflection
 Imports System.Windows.Forms
 Imports LineWin
 
-' The retail page's goods jobs whose answers the stand-in cloud server now works out from the kept documents (Robno2.vb):
+' The retail page's goods jobs whose answers the stand-in cloud server now works out from the kept documents (RobnoIzvjestajiIAkcije.vb):
 ' the store receives its goods through the program's own retail calculation (JobsInventureTests' seed and calculation),
 ' then an inventory is counted and printed through its screen, a second calculation of the same supplier's invoice is
 ' refused, more lines come into the calculation from a sheet and from a customer's exported invoice, its dependent cost

@@ -85,7 +85,7 @@ Partial Public Class Store
                 Return New Dictionary(Of String, Object) From {{"", ds}, {"sMessage", ""}}
             Case "POS_PopulateGid"
                 ' The till's "to the room" (POSSobeForm): the kept stays (family Posjete) of the hotel property (Objekti) whose
-                ' warehouse or minibar warehouse is the till's, as the hotel journal's link lists them (Podforme4.vb).
+                ' warehouse or minibar warehouse is the till's, as the hotel journal's link lists them (PodformeHotela.vb).
                 Dim t As New DataTable("Sobe")
                 For Each k In {"POSS_ID", "OdDatum", "DoDatum", "Osoba", "BrojSobe", "POSS_SOB_TIP", "POSS_SOB_KAT"}
                     t.Columns.Add(k, If(k = "POSS_ID", GetType(Integer), If(k.EndsWith("Datum"), GetType(Date), GetType(String))))
@@ -102,7 +102,7 @@ Partial Public Class Store
                 Dim ds As New DataSet(op.Name) : ds.Tables.Add(t)
                 Return New Dictionary(Of String, Object) From {{"", ds}, {"sMessage", ""}}
             Case "Fiskalizacija_PopulateCurrentRow"
-                ' The fiscal register's row after a ticket's save (CRMSingle's call back): the kept device of the ID sent (Ostalo2.vb),
+                ' The fiscal register's row after a ticket's save (CRMSingle's call back): the kept device of the ID sent (SefRegistarIPolog.vb),
                 ' its ticket columns (TEH_*) empty as the register's grid gives them (their source is not told).
                 Dim ds As New DataSet(op.Name)
                 SyncLock _lock
