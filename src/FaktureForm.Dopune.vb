@@ -822,7 +822,7 @@ Partial Public Class FaktureForm
     End Sub
 #End Region
 
-#Region "Događaji bez rukovaoca (issue 16)"
+#Region "Događaji bez rukovaoca"
     ''' <summary>A complaint invoice shows the RF field (the document it complains of), which the designer hides, as FUFaktureForm shows its RF.</summary>
     Private Sub ComboVrstaFakture_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboVrstaFakture.SelectedIndexChanged
         Dim reklamirana As Boolean = (ComboVrstaFakture.SelectedIndex = VrsteFaktureIndex.ReklamiranaFaktura)
@@ -1004,7 +1004,7 @@ Partial Public Class FaktureForm
     End Sub
 #End Region
 
-#Region "Događaji bez rukovaoca (issue 16), drugi prolaz"
+#Region "Događaji bez rukovaoca, drugi prolaz"
     ''' <summary>True when a real header is focused (not the invalid handle or the auto-filter row), as the services check it.</summary>
     Private Function FokusiranaFaktura() As Boolean
         Return Not (GVZag.FocusedRowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle Or GVZag.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle)

@@ -1,6 +1,6 @@
 Imports LineWin
 
-' The program's own helper and cache classes (issue 8): one rule each, through the program's code.
+' The program's own helper and cache classes: one rule each, through the program's code.
 Public Class ClassTests
 
     Private Shared Function Stavke() As DataTable

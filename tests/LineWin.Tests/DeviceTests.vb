@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports LineWin
 Imports Microsoft.Win32
 
-' POS and fiscal devices (issue 17): a till receipt reaching the fiscal printer's file, and the
+' POS and fiscal devices: a till receipt reaching the fiscal printer's file, and the
 ' till's printer choice offering the printers registered for OPOS (the POS for .NET stand-in).
 Public Class DeviceTests
 

@@ -4,7 +4,7 @@ Imports System.Reflection
 Imports System.Windows.Forms
 Imports LineWin
 
-' Handlers joined for issue 16 on the screens EventTests does not cover: each test raises the event the
+' Handlers joined on the screens EventTests does not cover: each test raises the event the
 ' way Windows Forms does (the control's protected On<Event>, or the property that raises it) and checks
 ' what the screen's handler gives back.
 Public Class Events1Tests

@@ -1,7 +1,7 @@
 Imports System.IO
 Imports LineWin
 
-' Handlers joined for issue 16 on the screens that EventTests does not cover: the event is raised on the
+' Handlers joined on the screens that EventTests does not cover: the event is raised on the
 ' screen's own control and the screen's handler does its job, against the stand-in cloud server
 ' (stubs/CloudServer) on the port of the address the program calls (modPomocneFunkcije.CloudBaseAddress).
 Public Class Events2Tests

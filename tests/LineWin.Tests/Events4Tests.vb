@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports System.Windows.Forms
 Imports LineWin
 
-' Events of the fourth group of screens reach the handlers written for them (issue 16). Each test raises the
+' Events of the fourth group of screens reach the handlers written for them. Each test raises the
 ' event on the control as Windows Forms does (its protected On<Event> method; a bar item's click, a grid's key)
 ' and checks what the job rests on: what the stand-in cloud server (in-process, 127.0.0.1) was sent and gives
 ' back, the line taken into the editor, the screen opened.

@@ -4,7 +4,7 @@ Imports System.Reflection
 Imports System.Windows.Forms
 Imports LineWin
 
-' Events of the invoice screens reach the handlers written or joined for them (issue 16, fifth group). Each test
+' Events of the invoice screens reach the handlers written or joined for them (fifth group). Each test
 ' raises the event on the real screen as Windows Forms does (a field's Validated, a menu item's click) and checks what
 ' the job rests on: the due date a customer gives, the copy and storno the stand-in cloud server (in-process,
 ' 127.0.0.1, seeded as JobsFUTests seeds it) keeps with their lines, the template print opened for the chosen invoices.

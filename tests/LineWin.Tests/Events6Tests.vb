@@ -4,7 +4,7 @@ Imports System.Windows.Forms
 Imports LineWin
 Imports Microsoft.Win32
 
-' Events of the sixth group of screens reach the handlers written for them (issue 16): the retail till's buyer field
+' Events of the sixth group of screens reach the handlers written for them: the retail till's buyer field
 ' and the warehouse's header picture. The screens open from MainForm's ribbon on JobsPOSTests' store and till, and the
 ' stand-in cloud server (stubs/CloudServer, in-process on 127.0.0.1) keeps what was saved.
 Public Class Events6Tests

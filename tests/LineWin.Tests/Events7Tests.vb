@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports System.Windows.Forms
 Imports LineWin
 
-' Events of the seventh group reach the handlers written for them (issue 16): the article editor's warehouse grid, the
+' Events of the seventh group reach the handlers written for them: the article editor's warehouse grid, the
 ' policies' report button and the invoices' health fund invoice. The screens open from MainForm's SIF page on JobsPOSTests' store with a second
 ' warehouse, and the stand-in cloud server (stubs/CloudServer, in-process on 127.0.0.1) keeps the price list rows the
 ' article's save registers.

@@ -225,7 +225,7 @@ Public Class JobsArtikliTests
         End Using
     End Sub
 
-    ''' <summary>Issue 16: the FZO field's double click opens its codes in the FZO grid (ArtikliFZOForm), whose save gives them back.</summary>
+    ''' <summary>The FZO field's double click opens its codes in the FZO grid (ArtikliFZOForm), whose save gives them back.</summary>
     <Fact>
     Public Sub ArtikliFzoDoubleClickEditsTheCodesInTheirGrid()
         Using f = Glavna()

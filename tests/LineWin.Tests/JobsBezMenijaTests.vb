@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports System.Windows.Forms
 Imports LineWin
 
-' Issue 20: screens that no menu opens, run from the screen that opens them as a person does (a button or a label of
+' Screens that no menu opens, run from the screen that opens them as a person does (a button or a label of
 ' the host); the stand-in cloud server (stubs/CloudServer, BezMenija.vb) answers from its kept rows.
 Public Class JobsBezMenijaTests
     Implements IDisposable

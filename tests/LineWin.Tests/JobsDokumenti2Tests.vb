@@ -4,7 +4,7 @@ Imports System.Reflection
 Imports System.Windows.Forms
 Imports LineWin
 
-' Goods documents and orders beyond their save (issue 19): the exchange rates the invoices' currency rests on, the
+' Goods documents and orders beyond their save: the exchange rates the invoices' currency rests on, the
 ' deletes of orders and their lines, the documents made from an order. Each job is run from MainForm's ribbon click
 ' against the stand-in cloud server (stubs/CloudServer, in-process on 127.0.0.1), and the program's own reload reads
 ' the result back.
@@ -466,7 +466,7 @@ Public Class JobsDokumenti2Tests
         End Try
     End Sub
 
-    ' Events (issue 16): the service invoices' list menu item for the automatic invoices opens their overview as a
+    ' Events: the service invoices' list menu item for the automatic invoices opens their overview as a
     ' screen of the main window, as FaktureForm's same item does.
     <Fact>
     Public Sub EventsServiceInvoicesAutomaticInvoicesMenuOpensTheirOverview()

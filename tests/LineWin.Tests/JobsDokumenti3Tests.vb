@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports System.Windows.Forms
 Imports LineWin
 
-' Goods documents beyond their save, third round (issue 19): the deletes of a transfer and of a supplier order. Each
+' Goods documents beyond their save, third round: the deletes of a transfer and of a supplier order. Each
 ' job is run from MainForm's ribbon click against the stand-in cloud server (stubs/CloudServer, in-process on
 ' 127.0.0.1), and the program's own reload reads the result back. The seed, the code lists, the customer order and
 ' the small helpers are JobsDokumenti2Tests' (called by reflection, as that class calls JobsProizvodnjaTests').

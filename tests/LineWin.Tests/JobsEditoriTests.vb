@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports System.Windows.Forms
 Imports LineWin
 
-' Issue 36 (points 4-6): what the screens expect of the library's spin edit, pivot grid and grid, through the program's
+' What the screens expect of the library's spin edit, pivot grid and grid, through the program's
 ' own screens against the stand-in cloud server (stubs/CloudServer, in-process on 127.0.0.1) with JobsAlatiTests' seed
 ' and nine customers of the dashboard.
 Public Class JobsEditoriTests

@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports LineWin
 
 ' The invoices' and reversals' checks, prints and actions that the stand-in cloud server now works out from what the
-' screens saved (issues 43 and 44, stubs/CloudServer/Fakture.vb): each job runs from MainForm's ribbon against the
+' screens saved (stubs/CloudServer/Fakture.vb): each job runs from MainForm's ribbon against the
 ' stand-in server (in-process on 127.0.0.1), on documents saved through the program's own screens.
 Public Class JobsFaktureOdgovoriTests
     Implements IDisposable

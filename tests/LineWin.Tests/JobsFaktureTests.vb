@@ -241,7 +241,7 @@ Public Class JobsFaktureTests
         End Try
     End Sub
 
-    ' Events (issue 16): the invoice list's context menu item for the automatic invoices opens their overview as a
+    ' Events: the invoice list's context menu item for the automatic invoices opens their overview as a
     ' screen of the main window, as the main window's own item does.
     <Fact>
     Public Sub EventsAutomaticInvoicesMenuOpensTheirOverview()

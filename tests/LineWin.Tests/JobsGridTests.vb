@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports System.Windows.Forms
 Imports LineWin
 
-' The grids as a person uses them (issue 36, points 1-3): a click on a row's check mark, a payment method picked in an
+' The grids as a person uses them: a click on a row's check mark, a payment method picked in an
 ' invoice's payment grid, and the filter row typed into. The screens are opened from the main window's ribbon against the
 ' stand-in server; the grid is driven through its own window (its DataGridView's mouse and editing control, its filter box).
 Public Class JobsGridTests

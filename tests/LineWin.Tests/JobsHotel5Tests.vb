@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports System.Windows.Forms
 Imports LineWin
 
-' The prints and checks that the stand-in server now works out from what was kept (issues 43 and 44, the hotel's,
+' The prints and checks that the stand-in server now works out from what was kept (the hotel's,
 ' travel orders', production's and service's part: stubs/CloudServer/IspisiHotelaIUgovora.vb, Proizvodnja.vb): each job run through
 ' its screen as a person runs it, its data saved through the program, the print read from its preview (its PDF) or the
 ' screen's own grid.
@@ -33,7 +33,7 @@ Public Class JobsHotel5Tests
         GL_SERVISI = 0
     End Sub
 
-    ' The truck travel orders (AL page, issue 43): two saved, the print of the focused one (ALPutniVozilaTeretniReport,
+    ' The truck travel orders (AL page): two saved, the print of the focused one (ALPutniVozilaTeretniReport,
     ' PutniTeretni_Print) shows its number, driver, route and vehicle, not the other's.
     <Fact>
     Public Sub TruckTravelOrderPrintShowsItsNumberDriverRouteAndVehicle()
@@ -157,7 +157,7 @@ Public Class JobsHotel5Tests
         Return folder
     End Function
 
-    ' A work order's number (PRO page RadniNalogForm, DaLiRadniNalogSaOvimBrojemVecPostoji, issue 44's checks that never
+    ' A work order's number (PRO page RadniNalogForm, DaLiRadniNalogSaOvimBrojemVecPostoji, a check that never
     ' fired): order 1 of production warehouse 3 saved, a second order under the same number is refused with a warning and
     ' not saved; under number 2 it saves.
     <Fact>

@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Windows.Forms
 Imports LineWin
 
-' What the reports print where they rest on the reporting library (issue 35): a label's bracketed field names and
+' What the reports print where they rest on the reporting library: a label's bracketed field names and
 ' barcodes, the report header's first row, a detail report of descriptions once per invoice line, a footer's margin
 ' worked out from its own totals, unbound row numbers, a pivot table. Each printed through the program's screen or
 ' report class and read from the printed page (its PDF or its laid-out texts).

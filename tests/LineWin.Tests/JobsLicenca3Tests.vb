@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports System.Windows.Forms
 Imports LineWin
 
-' More jobs that a licence option opens or changes, run behind it (issue 32): each test grants its option itself (modMain's
+' More jobs that a licence option opens or changes, run behind it: each test grants its option itself (modMain's
 ' set of options, as JobsLicencaTests' SaLicencom) and takes it back; the main window opens the screen, the stand-in cloud
 ' server (stubs/CloudServer) answers from what was kept. The seed is JobsUpitiTests' (warehouses, K1/D1, A1/A2, U1/U2).
 Public Class JobsLicenca3Tests

@@ -4,7 +4,7 @@ Imports System.Text.RegularExpressions
 Imports System.Windows.Forms
 Imports LineWin
 
-' The invoices' jobs that the program opens or changes only under a licence option, run behind it (issue 32): each test
+' The invoices' jobs that the program opens or changes only under a licence option, run behind it: each test
 ' grants its option itself (modMain's set of options) and takes it back; the main window opens the job, the stand-in cloud
 ' server (stubs/CloudServer) answers it from what was kept, and its mail service (Posta.vb) delivers the mails sent.
 Public Class JobsLicenca4Tests

@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports System.Windows.Forms
 Imports LineWin
 
-' The supplier orders' wizards beyond the line wizard (issue 19): the consolidated order of the header wizard
+' The supplier orders' wizards beyond the line wizard: the consolidated order of the header wizard
 ' (NarudzbeDobavWizardZag) made from the customer orders, worked in its screen (NarudzbeDobavZbirna) and closed into a
 ' supplier order. Opened from MainForm's ribbon click against the stand-in cloud server (stubs/CloudServer,
 ' in-process on 127.0.0.1); the order wizards that propose lines (automatic, up to the maximum) from the documents

@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Windows.Forms
 Imports LineWin
 
-' The PRO page's remaining order and material jobs (issue 19): the supplier order made from the work orders' material
+' The PRO page's remaining order and material jobs: the supplier order made from the work orders' material
 ' (NarudzbeDobavForm's btnIzRadnihNaloga, NarudzbeDobavWizardRadN), the material stock report (btnPROStanjeMaterijala)
 ' and the contracts' realization (btnPROUgovori, RMUpitnaUgovoriZENDELOR). Opened from MainForm's ribbon against the
 ' stand-in cloud server (stubs/CloudServer, in-process on 127.0.0.1), seeded as JobsNarudzbe2Tests (JobsUpitiTests'

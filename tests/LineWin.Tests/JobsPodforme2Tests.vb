@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Windows.Forms
 Imports LineWin
 
-' More sub-dialogs of the documents' screens (issue 20), each run from its host screen opened from its ribbon item; the
+' More sub-dialogs of the documents' screens, each run from its host screen opened from its ribbon item; the
 ' goods documents' seed of JobsRMTests with a goods account and one cost kind (transport) added.
 Public Class JobsPodforme2Tests
     Implements IDisposable

@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports System.Windows.Forms
 Imports LineWin
 
-' The sub-dialogs reached only from other screens (issue 20), third part: the payment orders' (VirmaniForm) and the admin
+' The sub-dialogs reached only from other screens, third part: the payment orders' (VirmaniForm) and the admin
 ' manager's (AdminManagerForm). The host is opened from its ribbon item, the dialog from the host's own control, and what
 ' the dialog did is read back on the host, in the registry or through the program's own reload from the stand-in server.
 Public Class JobsPodforme3Tests

@@ -1,4 +1,4 @@
-' Sub-dialogs reached only from other screens (issue 20): the host is opened from its ribbon item, the dialog from the
+' Sub-dialogs reached only from other screens: the host is opened from its ribbon item, the dialog from the
 ' host's own control, and what the dialog did is read back on it or on the host. Seeds and screen helpers are the
 ' siblings' (JobsHotelTests, JobsGKUpitTests, JobsPOSTests, JobsServisTests, JobsAlatiTests), called, not copied.
 Public Class JobsPodforme4Tests

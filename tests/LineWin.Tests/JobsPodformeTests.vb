@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports System.Windows.Forms
 Imports LineWin
 
-' The sub-dialogs that the documents' screens open from their own buttons and menus (issue 20): each host screen is
+' The sub-dialogs that the documents' screens open from their own buttons and menus: each host screen is
 ' opened from its ribbon item, the dialog from the host, and what the dialog did is read back on the host or in the
 ' server's kept rows. The seeds, code lists and screen helpers are JobsFaktureTests' and JobsRMTests' own (called, not copied).
 Public Class JobsPodformeTests

@@ -48,7 +48,7 @@ Public Class JobsVirmaniTests
         Return CType(v.GControl.DataSource, DataTable).Rows.Cast(Of DataRow)()
     End Function
 
-    ' Issue 43's hand run: two orders saved, both ticked, printed; the page shows both with payer, purpose, recipient,
+    ' As a person runs it: two orders saved, both ticked, printed; the page shows both with payer, purpose, recipient,
     ' accounts and amounts.
     <Fact>
     Public Sub PrintOfTwoTickedOrdersShowsBothWithTheirValues()
@@ -103,7 +103,7 @@ Public Class JobsVirmaniTests
         JobsKnjizenjeTests.Sifre()
     End Sub
 
-    ' Issue 44: the partners' debt limits (SIF partners' option "Limit", PartneriLimiti): K1 given a limit of 500.00 holding
+    ' The partners' debt limits (SIF partners' option "Limit", PartneriLimiti): K1 given a limit of 500.00 holding
     ' from the first of the year, its service invoice posted (gross 222.30 on its buyer's account): the list shows K1 with
     ' the limit, 222.30 used and 277.70 left.
     <Fact>
@@ -163,7 +163,7 @@ Public Class JobsVirmaniTests
         End Try
     End Sub
 
-    ' Issue 44: the orders made from a payroll (AL page, the orders' option "from the payroll"): the March payroll of two
+    ' The orders made from a payroll (AL page, the orders' option "from the payroll"): the March payroll of two
     ' workers (as JobsPlate2Tests makes it: R1 cash 621, R2 465.75) gives each worker's cash to his account.
     <Fact>
     Public Sub OrdersFromAPayrollPayEachWorkersCashToHisAccount()
@@ -199,7 +199,7 @@ Public Class JobsVirmaniTests
         End Using
     End Sub
 
-    ' Issue 44: the payroll's SOX export (GK "Export" -> "Export Nokia Payroll", GKNokiaPayrollForm): the March payroll of
+    ' The payroll's SOX export (GK "Export" -> "Export Nokia Payroll", GKNokiaPayrollForm): the March payroll of
     ' two workers (made as above) fills the template's two sheets ("Template" and "All WT", as the template loaded has
     ' them): the head count and totals, each worker's base salary with his name split, the base's monthly gross and each
     ' worker's base, with the values the payroll screen lists.
@@ -267,7 +267,7 @@ Public Class JobsVirmaniTests
         Return zatvoreno
     End Function
 
-    ' Issue 44: an order's two lines imported from a CSV file (the journal's option Import CSV) are listed; the same order
+    ' An order's two lines imported from a CSV file (the journal's option Import CSV) are listed; the same order
     ' imported again is first asked about, since the check finds it kept (the question closed: nothing added); posted, its
     ' lines show as posted.
     <Fact>
@@ -300,7 +300,7 @@ Public Class JobsVirmaniTests
     End Sub
 
 
-    ' Issue 44: the partners' sheet import (SIF page, partners' option Import Excel): the first sheet adds two partners ("Append"),
+    ' The partners' sheet import (SIF page, partners' option Import Excel): the first sheet adds two partners ("Append"),
     ' the second gives one kept partner its e-mail ("Update") and passes over a code not kept.
     <Fact>
     Public Sub PartnersSheetAddsNewCodesAndUpdatesTheKeptOnes()

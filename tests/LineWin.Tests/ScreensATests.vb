@@ -1,7 +1,7 @@
 Imports System.IO
 Imports LineWin
 
-' The screens of issue 14 (general ledger, payroll, code lists, start-up), each through its own code: it loads
+' The screens of the general ledger, payroll, code lists and start-up, each through its own code: it loads
 ' what the stand-in cloud server (stubs/CloudServer, started in the test on the program's default address
 ' 127.0.0.1:8733) answers for data the test seeded or saved through the program, or hands a pick back to its caller.
 Public Class ScreensATests

@@ -5,7 +5,7 @@ Imports System.Xml
 Imports System.Xml.Serialization
 Imports LineWin
 
-' The screens of issue 15 (part B), each through its own code. The services answer from a small host on
+' The screens of part B, each through its own code. The services answer from a small host on
 ' 127.0.0.1:8733/bl/ (the address the program's settings give to Get_BL_Service_URI) that replies to every
 ' operation with the body a test sets, and keeps the request it got; a test whose answer the stand-in cloud
 ' server (stubs/CloudServer) works out from what the program saved runs that server in the host's place (StandIn).

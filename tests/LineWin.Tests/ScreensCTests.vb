@@ -1,7 +1,7 @@
 Imports System.IO
 Imports LineWin
 
-' The screens of issue 15, part C (hotel, customer club, real estate, POS), each through its own code against the
+' The screens of part C (hotel, customer club, real estate, POS), each through its own code against the
 ' stand-in cloud server (stubs/CloudServer) on the address of app.config (127.0.0.1:8733). What a read gives back
 ' is seeded as DataSet XML per operation family, or worked out by the server from what the program saved; saves go through
 ' the screen (or the program's own classes) and are read back through it.

@@ -5,7 +5,7 @@ Imports System.Reflection
 Imports System.Windows.Forms
 Imports LineWin
 
-' The start of issue 13 through the program's own code: the sign-in and company choice, AppLogin, the licence
+' The start through the program's own code: the sign-in and company choice, AppLogin, the licence
 ' and the rights on the main window's ribbon, and one ribbon click. The stand-in cloud server (stubs/CloudServer)
 ' runs in the test on a free port of 127.0.0.1, and the program's CloudBaseAddress points at it.
 Public Class StartTests
