@@ -1,8 +1,8 @@
 Imports System.Windows.Forms
 
 ' Split classes joined into one: ArtikliForm and MojaFirmaForm get their only InitializeComponent from
-' their pieces ArtikliForm.InitializeComponent.Designer.vb and MojaFirmaForm.InitializeComponent.Designer.vb. The forms are looked up by name so that this file compiles while they
-' are still kept out of the build.
+' their pieces ArtikliForm.InitializeComponent.Designer.vb and MojaFirmaForm.InitializeComponent.Designer.vb.
+' The forms are looked up by name.
 Public Class PiecesTests
 
     Private Shared Function NewForm(name As String) As Form
