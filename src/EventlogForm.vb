@@ -130,7 +130,7 @@ Public Class EventlogForm
             If e.KeyCode = Keys.A Then
                 ShowInputForm("Lozinka:", True, "lorneTra EDI")
 
-                If gInputFormOdogovor = "sql" Then
+                If String.Equals(gInputFormOdogovor, System.Configuration.ConfigurationManager.AppSettings("EventLogPassword")) Then
 
                     Dim ws As New CloudAlati.CloudAlatiClient()
                     ws.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
