@@ -81,7 +81,7 @@ Module modConstants
     ''' "LineWin\".
     ''' </summary>
     Friend gTempFolder As String = System.IO.Path.GetTempPath & "LineWin\"
-    Friend gZipPassword = "ZIP_PASSWORD_PLACEHOLDER"
+    Friend gZipPassword = System.Configuration.ConfigurationManager.AppSettings("ZipPassword")
 
 #Region " Konstante "
 
