@@ -102,7 +102,6 @@ Partial Public Class FiskalizacijaForm
         Dim myPOSTOJECI As String = ""
 
         Dim myFolderParentSarajevo As String = "Z:\AA-Fiskalizacija 2010\Ugovori po klijentima II krug\Sarajevo\"
-        myFolderParentSarajevo = "C:\Temp\"
         Dim di As DirectoryInfo
 
 
