@@ -1521,7 +1521,7 @@ Partial Class RMKartice
         Me.XrLabel42.StylePriority.UseFont = False
         Me.XrLabel42.StylePriority.UseTextAlignment = False
         XrSummary14.FormatString = "{0:n2}"
-        XrSummary14.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        XrSummary14.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel42.Summary = XrSummary14
         Me.XrLabel42.Text = "XrLabel42"
         Me.XrLabel42.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -1555,7 +1555,7 @@ Partial Class RMKartice
         Me.XrLabel44.StylePriority.UseFont = False
         Me.XrLabel44.StylePriority.UseTextAlignment = False
         XrSummary15.FormatString = "{0:n2}"
-        XrSummary15.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        XrSummary15.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel44.Summary = XrSummary15
         Me.XrLabel44.Text = "XrLabel44"
         Me.XrLabel44.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -1575,7 +1575,7 @@ Partial Class RMKartice
         Me.XrLabel45.StylePriority.UseFont = False
         Me.XrLabel45.StylePriority.UseTextAlignment = False
         XrSummary16.FormatString = "{0:n2}"
-        XrSummary16.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        XrSummary16.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel45.Summary = XrSummary16
         Me.XrLabel45.Text = "XrLabel45"
         Me.XrLabel45.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -1595,7 +1595,7 @@ Partial Class RMKartice
         Me.XrLabel46.StylePriority.UseFont = False
         Me.XrLabel46.StylePriority.UseTextAlignment = False
         XrSummary17.FormatString = "{0:n2}"
-        XrSummary17.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        XrSummary17.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel46.Summary = XrSummary17
         Me.XrLabel46.Text = "XrLabel46"
         Me.XrLabel46.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -1615,7 +1615,7 @@ Partial Class RMKartice
         Me.XrLabel47.StylePriority.UseFont = False
         Me.XrLabel47.StylePriority.UseTextAlignment = False
         XrSummary18.FormatString = "{0:n2}"
-        XrSummary18.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        XrSummary18.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel47.Summary = XrSummary18
         Me.XrLabel47.Text = "XrLabel47"
         Me.XrLabel47.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -1635,7 +1635,7 @@ Partial Class RMKartice
         Me.XrLabel48.StylePriority.UseFont = False
         Me.XrLabel48.StylePriority.UseTextAlignment = False
         XrSummary19.FormatString = "{0:n2}"
-        XrSummary19.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        XrSummary19.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel48.Summary = XrSummary19
         Me.XrLabel48.Text = "XrLabel48"
         Me.XrLabel48.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -1655,7 +1655,7 @@ Partial Class RMKartice
         Me.XrLabel49.StylePriority.UseFont = False
         Me.XrLabel49.StylePriority.UseTextAlignment = False
         XrSummary20.FormatString = "{0:n2}"
-        XrSummary20.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        XrSummary20.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel49.Summary = XrSummary20
         Me.XrLabel49.Text = "XrLabel49"
         Me.XrLabel49.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -1675,7 +1675,7 @@ Partial Class RMKartice
         Me.XrLabel50.StylePriority.UseFont = False
         Me.XrLabel50.StylePriority.UseTextAlignment = False
         XrSummary21.FormatString = "{0:n2}"
-        XrSummary21.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        XrSummary21.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel50.Summary = XrSummary21
         Me.XrLabel50.Text = "XrLabel50"
         Me.XrLabel50.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -1696,7 +1696,7 @@ Partial Class RMKartice
         Me.XrLabel51.StylePriority.UseFont = False
         Me.XrLabel51.StylePriority.UseTextAlignment = False
         XrSummary22.FormatString = "{0:n2}"
-        XrSummary22.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        XrSummary22.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel51.Summary = XrSummary22
         Me.XrLabel51.Text = "XrLabel51"
         Me.XrLabel51.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -1716,7 +1716,7 @@ Partial Class RMKartice
         Me.XrLabel52.StylePriority.UseFont = False
         Me.XrLabel52.StylePriority.UseTextAlignment = False
         XrSummary23.FormatString = "{0:n2}"
-        XrSummary23.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        XrSummary23.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel52.Summary = XrSummary23
         Me.XrLabel52.Text = "XrLabel52"
         Me.XrLabel52.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -1736,7 +1736,7 @@ Partial Class RMKartice
         Me.XrLabel53.StylePriority.UseFont = False
         Me.XrLabel53.StylePriority.UseTextAlignment = False
         XrSummary24.FormatString = "{0:n2}"
-        XrSummary24.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        XrSummary24.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel53.Summary = XrSummary24
         Me.XrLabel53.Text = "XrLabel53"
         Me.XrLabel53.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -1756,7 +1756,7 @@ Partial Class RMKartice
         Me.XrLabel54.StylePriority.UseFont = False
         Me.XrLabel54.StylePriority.UseTextAlignment = False
         XrSummary25.FormatString = "{0:n2}"
-        XrSummary25.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        XrSummary25.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel54.Summary = XrSummary25
         Me.XrLabel54.Text = "XrLabel54"
         Me.XrLabel54.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -1776,7 +1776,7 @@ Partial Class RMKartice
         Me.XrLabel55.StylePriority.UseFont = False
         Me.XrLabel55.StylePriority.UseTextAlignment = False
         XrSummary26.FormatString = "{0:n2}"
-        XrSummary26.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        XrSummary26.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel55.Summary = XrSummary26
         Me.XrLabel55.Text = "XrLabel55"
         Me.XrLabel55.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -1836,7 +1836,7 @@ Partial Class RMKartice
         Me.XrLabel13.StylePriority.UseFont = False
         Me.XrLabel13.StylePriority.UseTextAlignment = False
         XrSummary27.FormatString = "{0:n2}"
-        XrSummary27.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        XrSummary27.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel13.Summary = XrSummary27
         Me.XrLabel13.Text = "XrLabel13"
         Me.XrLabel13.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -1870,7 +1870,7 @@ Partial Class RMKartice
         Me.XrLabel16.StylePriority.UseFont = False
         Me.XrLabel16.StylePriority.UseTextAlignment = False
         XrSummary28.FormatString = "{0:n2}"
-        XrSummary28.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        XrSummary28.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel16.Summary = XrSummary28
         Me.XrLabel16.Text = "XrLabel16"
         Me.XrLabel16.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -1890,7 +1890,7 @@ Partial Class RMKartice
         Me.XrLabel19.StylePriority.UseFont = False
         Me.XrLabel19.StylePriority.UseTextAlignment = False
         XrSummary29.FormatString = "{0:n2}"
-        XrSummary29.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        XrSummary29.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel19.Summary = XrSummary29
         Me.XrLabel19.Text = "XrLabel19"
         Me.XrLabel19.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -1910,7 +1910,7 @@ Partial Class RMKartice
         Me.XrLabel20.StylePriority.UseFont = False
         Me.XrLabel20.StylePriority.UseTextAlignment = False
         XrSummary30.FormatString = "{0:n2}"
-        XrSummary30.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        XrSummary30.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel20.Summary = XrSummary30
         Me.XrLabel20.Text = "XrLabel20"
         Me.XrLabel20.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -1930,7 +1930,7 @@ Partial Class RMKartice
         Me.XrLabel22.StylePriority.UseFont = False
         Me.XrLabel22.StylePriority.UseTextAlignment = False
         XrSummary31.FormatString = "{0:n2}"
-        XrSummary31.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        XrSummary31.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel22.Summary = XrSummary31
         Me.XrLabel22.Text = "XrLabel22"
         Me.XrLabel22.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -1950,7 +1950,7 @@ Partial Class RMKartice
         Me.XrLabel23.StylePriority.UseFont = False
         Me.XrLabel23.StylePriority.UseTextAlignment = False
         XrSummary32.FormatString = "{0:n2}"
-        XrSummary32.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        XrSummary32.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel23.Summary = XrSummary32
         Me.XrLabel23.Text = "XrLabel23"
         Me.XrLabel23.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -1970,7 +1970,7 @@ Partial Class RMKartice
         Me.XrLabel24.StylePriority.UseFont = False
         Me.XrLabel24.StylePriority.UseTextAlignment = False
         XrSummary33.FormatString = "{0:n2}"
-        XrSummary33.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        XrSummary33.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel24.Summary = XrSummary33
         Me.XrLabel24.Text = "XrLabel24"
         Me.XrLabel24.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -1990,7 +1990,7 @@ Partial Class RMKartice
         Me.XrLabel25.StylePriority.UseFont = False
         Me.XrLabel25.StylePriority.UseTextAlignment = False
         XrSummary34.FormatString = "{0:n2}"
-        XrSummary34.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        XrSummary34.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel25.Summary = XrSummary34
         Me.XrLabel25.Text = "XrLabel25"
         Me.XrLabel25.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -2011,7 +2011,7 @@ Partial Class RMKartice
         Me.XrLabel29.StylePriority.UseFont = False
         Me.XrLabel29.StylePriority.UseTextAlignment = False
         XrSummary35.FormatString = "{0:n2}"
-        XrSummary35.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        XrSummary35.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel29.Summary = XrSummary35
         Me.XrLabel29.Text = "XrLabel29"
         Me.XrLabel29.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -2031,7 +2031,7 @@ Partial Class RMKartice
         Me.XrLabel36.StylePriority.UseFont = False
         Me.XrLabel36.StylePriority.UseTextAlignment = False
         XrSummary36.FormatString = "{0:n2}"
-        XrSummary36.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        XrSummary36.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel36.Summary = XrSummary36
         Me.XrLabel36.Text = "XrLabel36"
         Me.XrLabel36.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -2051,7 +2051,7 @@ Partial Class RMKartice
         Me.XrLabel37.StylePriority.UseFont = False
         Me.XrLabel37.StylePriority.UseTextAlignment = False
         XrSummary37.FormatString = "{0:n2}"
-        XrSummary37.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        XrSummary37.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel37.Summary = XrSummary37
         Me.XrLabel37.Text = "XrLabel37"
         Me.XrLabel37.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -2071,7 +2071,7 @@ Partial Class RMKartice
         Me.XrLabel38.StylePriority.UseFont = False
         Me.XrLabel38.StylePriority.UseTextAlignment = False
         XrSummary38.FormatString = "{0:n2}"
-        XrSummary38.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        XrSummary38.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel38.Summary = XrSummary38
         Me.XrLabel38.Text = "XrLabel38"
         Me.XrLabel38.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
@@ -2091,7 +2091,7 @@ Partial Class RMKartice
         Me.XrLabel40.StylePriority.UseFont = False
         Me.XrLabel40.StylePriority.UseTextAlignment = False
         XrSummary39.FormatString = "{0:n2}"
-        XrSummary39.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        XrSummary39.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel40.Summary = XrSummary39
         Me.XrLabel40.Text = "XrLabel40"
         Me.XrLabel40.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight

@@ -230,6 +230,25 @@ Public Class JobsUpitRobnoTests
         End Using
     End Sub
 
+    ' The articles' card of both articles: each article's header line sums its own lines, A1 10 in and 4 out, A2 20 in
+    ' and nothing out (not A1's lines with its own).
+    <Fact>
+    Public Sub ArticlesCardHeadersSumEachArticlesOwnLines()
+        Dokumenti()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim k = Otvori(Of RMKarticeUpitnaForm)(f, f.rpVP, f.btnVPKarticeArtikala)
+            Ucitana(k)
+            k.rgVrsta.SelectedIndex = 1
+            Dim redovi = Ispisano(k.btnPrintaj)
+            ' A header as printed: code, name, discount ..., quantity in (12th from the end) ..., quantity out (6th from the end) ..., each with two decimals.
+            Dim zbir = Function(sifra As String) redovi.Where(Function(r) r(0) = sifra).Select(Function(r) r(r.Length - 12) & "|" & r(r.Length - 6)).Single()
+            Assert.Equal(FormatNumber(10, 2) & "|" & FormatNumber(4, 2), zbir("A1"))
+            Assert.Equal(FormatNumber(20, 2) & "|" & FormatNumber(0, 2), zbir("A2"))
+            ZatvoriPoruke(Sub() k.Close())
+        End Using
+    End Sub
+
     ' The stock list from the VP page: with no group ticked it warns; for warehouse 1 today it lists A1 with 6 (10 in,
     ' 4 out) and A2 with 20, each with its value (in less out) at the price the screen proposes.
     <Fact>
