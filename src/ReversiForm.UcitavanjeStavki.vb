@@ -443,14 +443,16 @@ Partial Public Class ReversiForm
                 zagId = CInt(GVZag.GetRowCellValue(GVZag.FocusedRowHandle, colREZ_ID))
                 myFazRowIndex = GVZag.FocusedRowHandle
 
-                classRMRevZag.Delete(CInt(ids))
+                For Each id As String In ids.Split(","c)
+                    classRMRevZag.Delete(CInt(id))
+                Next
 
                 ' After the database delete, the same selected rows are taken out of the local
                 ' table so the grid matches without reloading.
                 Dim selectedRowsGV_A As Integer()
                 selectedRowsGV_A = GVZag.GetSelectedRows()
-                For Each i In selectedRowsGV_A
-                    dtZag.Rows.Remove(GVZag.GetDataRow(i))
+                For Each drZag As DataRow In Array.ConvertAll(selectedRowsGV_A, Function(h As Integer) GVZag.GetDataRow(h))
+                    dtZag.Rows.Remove(drZag)
 
                 Next
 

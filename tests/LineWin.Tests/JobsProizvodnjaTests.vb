@@ -245,6 +245,34 @@ Public Class JobsProizvodnjaTests
         End Using
     End Sub
 
+    ' Two reversals deleted together: the journal chosen again in the year box (after a year's archive; the list deletes
+    ' only there), both selected in the list (with the grid's multiple selection) and the Delete key's question answered
+    ' yes; the list shows neither. (The stand-in keeps no delete of a reversal, so a reload would still list them.)
+    <Fact>
+    Public Sub TwoSelectedReversalsAreDeletedTogether()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim r = Otvori(Of ReversiForm)(f, f.rpPRO, f.btnPROReversi)
+            Ucitana(r)
+            Assert.True(Ucitan(r))
+            For n = 1 To 2
+                ZatvoriPoruke(Sub() Klik(r.btnNovoZaglavlje))
+                Assert.True(Ucitan(r))
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(r.btnSnimiZag)))
+                Assert.True(SacekajDok(Function() r.GVZag.RowCount = n AndAlso CInt(r.GVZag.GetFocusedRowCellValue(r.colREZ_ID)) > 0))
+            Next
+            r.cboGodina.EditValue = CStr(gUserGodina)
+            r.cboGodina.EditValue = "Dnevnik"
+            Assert.Equal(2, r.GVZag.RowCount)
+            r.GVZag.OptionsSelection.MultiSelect = True
+            r.GVZag.SelectRow(0)
+            r.GVZag.SelectRow(1)
+            Assert.Equal(1, JobsAlatiTests.Odgovori(Sub() GetType(DevExpress.XtraGrid.Views.Base.BaseView).GetMethod("OnHostKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.FlattenHierarchy).Invoke(r.GVZag, New Object() {New KeyEventArgs(Keys.Delete)})).Count)
+            Assert.Equal(0, r.GVZag.RowCount)
+            ZatvoriPoruke(Sub() r.Close())
+        End Using
+    End Sub
+
     ' The auxiliary documents and the reversals of the VP and PRO pages are one screen each: each item opens it for
     ' its page's kind of warehouse, and the reversals on that page's warehouse (VP 1, PRO 3).
     <Fact>
