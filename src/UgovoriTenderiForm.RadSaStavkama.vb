@@ -460,10 +460,12 @@ Partial Public Class UgovoriTenderiForm
         staid = GVSta.GetFocusedRowCellValue(colUGS_ID)
         myFasRowIndex = GVSta.FocusedRowHandle
 
-        classServisiRM.Tenderi_DeleteSta(staid)
-
         For Each myIndexRow In GVSta.GetSelectedRows()
-            dtSta.Rows.Remove(GVSta.GetDataRow(myIndexRow))
+            classServisiRM.Tenderi_DeleteSta(GVSta.GetRowCellValue(myIndexRow, colUGS_ID))
+        Next
+
+        For Each drSta As DataRow In Array.ConvertAll(GVSta.GetSelectedRows(), Function(h As Integer) GVSta.GetDataRow(h))
+            dtSta.Rows.Remove(drSta)
         Next
 
         GCSta.RefreshDataSource()

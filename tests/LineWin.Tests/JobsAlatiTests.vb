@@ -297,6 +297,45 @@ Public Class JobsAlatiTests
         End Using
     End Sub
 
+    ' A contract's two items selected together (with the grid's multiple selection) and deleted, the Delete key's question
+    ' answered yes: the list and the server keep neither.
+    <Fact>
+    Public Sub ContractsTwoSelectedItemsAreBothDeleted()
+        Sifre()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim u = Otvori(Of UgovoriTenderiForm)(f, f.rpALATI, f.ALUgovoriKupci)
+            Dim hs = u.Handle
+            Ucitaj(u)
+            Assert.True(SacekajDok(Function() TypeOf u.GCZag.DataSource Is DataTable))
+            Klik(u.btnNovoZaglavlje)
+            u.txtBroj.Text = "UG-8"
+            u.deDatum.EditValue = New Date(gUserGodina, 3, 1)
+            u.MRUNaslov.Text = "Godisnja isporuka"
+            ZatvoriPoruke(Sub() Unesi(u.txtPartner, "K1"))
+            Assert.Empty(TekstoviPoruka(Sub() Klik(u.btnSnimiZag)))
+            Assert.True(SacekajDok(Function() CInt(u.GVZag.GetRowCellValue(0, u.colUG_ID)) > 0))
+            Dim id = CInt(u.GVZag.GetRowCellValue(0, u.colUG_ID))
+            Klik(u.btnNovaStavka)
+            For Each sifra In {"A1", "A2"}
+                Unesi(u.txtSifra, sifra)
+                u.ceKolicina.EditValue = 4D
+                u.ceVPC.EditValue = 2.5D
+                Assert.Empty(TekstoviPoruka(Sub() Klik(u.btnSnimiSta)))
+            Next
+            Assert.True(SacekajDok(Function() u.GVSta.RowCount = 2 AndAlso {0, 1}.All(Function(i) CInt(u.GVSta.GetRowCellValue(i, u.colUGS_ID)) > 0)))
+            Klik(u.btnOtkaziSta)
+            Assert.True(SacekajFakturu(u))
+            u.GVSta.OptionsSelection.MultiSelect = True
+            u.GVSta.SelectRow(0)
+            u.GVSta.SelectRow(1)
+            Assert.Equal(1, Odgovori(Sub() GetType(DevExpress.XtraGrid.Views.Base.BaseView).GetMethod("OnHostKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.FlattenHierarchy).Invoke(u.GVSta, New Object() {New KeyEventArgs(Keys.Delete)})).Count)
+            Assert.Equal(0, u.GVSta.RowCount)
+            Assert.Equal(0, classServisiRM.Tenderi_PopulateGridSta(id).Rows.Count)
+            u.Close()
+        End Using
+    End Sub
+
     ' The splits (ALRascjepi -> NormativiForm(1)): titled as the tools page's work orders, a header without product is
     ' refused, a split of A1 into A2 and A3 is saved; the reopened screen reads it back, and the production page's norms
     ' (the same screen of kind 0, btnPRONormativi) do not list it.
