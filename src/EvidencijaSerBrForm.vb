@@ -704,8 +704,8 @@ Public Class EvidencijaSerBrForm
                             stanje = stanje + iGV2.GetRowCellValue(i, colSB_STANJE2)
                             iGV2.SetRowCellValue(i, colSB_STANJE2, stanje)
                             iGV2.SetRowCellValue(i, colSB_SIFRA2, GVSta.GetFocusedRowCellValue(colRMS_SIFRA))
-                            CType(GCSerBr2.DataSource, DataView).Table.Rows(iGV2.ViewRowHandleToDataSourceIndex(i)).Item("SB_STANJE") = stanje
-                            CType(GCSerBr2.DataSource, DataView).Table.Rows(iGV2.ViewRowHandleToDataSourceIndex(i)).Item("SB_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
+                            iGV2.GetDataRow(i).Item("SB_STANJE") = stanje
+                            iGV2.GetDataRow(i).Item("SB_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
 
                             foundRow = True
                             Exit For
@@ -723,8 +723,8 @@ Public Class EvidencijaSerBrForm
                                 stanje = stanje + iGV2.GetRowCellValue(i, colSB_STANJE2)
                                 iGV2.SetRowCellValue(i, colSB_STANJE2, stanje)
                                 iGV2.SetRowCellValue(i, colSB_SIFRA2, GVSta.GetFocusedRowCellValue(colRMS_SIFRA))
-                                CType(GCSerBr2.DataSource, DataView).Table.Rows(iGV2.ViewRowHandleToDataSourceIndex(i)).Item("SB_STANJE") = stanje
-                                CType(GCSerBr2.DataSource, DataView).Table.Rows(iGV2.ViewRowHandleToDataSourceIndex(i)).Item("SB_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
+                                iGV2.GetDataRow(i).Item("SB_STANJE") = stanje
+                                iGV2.GetDataRow(i).Item("SB_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
 
                                 foundRow = True
                                 Exit For
@@ -732,8 +732,8 @@ Public Class EvidencijaSerBrForm
                             stanje = stanje + iGV2.GetRowCellValue(i, colSB_STANJE2)
                             iGV2.SetRowCellValue(i, colSB_STANJE2, stanje)
                             iGV2.SetRowCellValue(i, colSB_SIFRA2, GVSta.GetFocusedRowCellValue(colRMS_SIFRA))
-                            CType(GCSerBr2.DataSource, DataView).Table.Rows(iGV2.ViewRowHandleToDataSourceIndex(i)).Item("SB_STANJE") = stanje
-                            CType(GCSerBr2.DataSource, DataView).Table.Rows(iGV2.ViewRowHandleToDataSourceIndex(i)).Item("SB_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
+                            iGV2.GetDataRow(i).Item("SB_STANJE") = stanje
+                            iGV2.GetDataRow(i).Item("SB_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
 
                             foundRow = True
                             Exit For
@@ -770,7 +770,7 @@ Public Class EvidencijaSerBrForm
                 If Not isUlazi Then 'provjeriti ovo sa ulazim za prenosnice
                     ' dodajRowIndex here is set by the single click that precedes every double
                     ' click on the left grid.
-                    dtSerBr1.Rows(gvSerBr1.GetDataSourceRowIndex(dodajRowIndex)).Item("SB_STANJE") = newStanje
+                    gvSerBr1.GetDataRow(dodajRowIndex).Item("SB_STANJE") = newStanje
                 End If
             Else
                 'ova kolicina precizno odgovara stanju
@@ -784,8 +784,8 @@ Public Class EvidencijaSerBrForm
                             stanje = stanje + iGV2.GetRowCellValue(i, colSB_STANJE2)
                             iGV2.SetRowCellValue(i, colSB_STANJE2, stanje)
                             iGV2.SetRowCellValue(i, colSB_SIFRA2, GVSta.GetFocusedRowCellValue(colRMS_SIFRA))
-                            CType(GCSerBr2.DataSource, DataView).Table.Rows(iGV2.ViewRowHandleToDataSourceIndex(i)).Item("SB_STANJE") = stanje
-                            CType(GCSerBr2.DataSource, DataView).Table.Rows(iGV2.ViewRowHandleToDataSourceIndex(i)).Item("SB_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
+                            iGV2.GetDataRow(i).Item("SB_STANJE") = stanje
+                            iGV2.GetDataRow(i).Item("SB_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
 
                             foundRow = True
                             Exit For
@@ -801,8 +801,8 @@ Public Class EvidencijaSerBrForm
                                 stanje = stanje + iGV2.GetRowCellValue(i, colSB_STANJE2)
                                 iGV2.SetRowCellValue(i, colSB_STANJE2, stanje)
                                 iGV2.SetRowCellValue(i, colSB_SIFRA2, GVSta.GetFocusedRowCellValue(colRMS_SIFRA))
-                                CType(GCSerBr2.DataSource, DataView).Table.Rows(iGV2.ViewRowHandleToDataSourceIndex(i)).Item("SB_STANJE") = stanje
-                                CType(GCSerBr2.DataSource, DataView).Table.Rows(iGV2.ViewRowHandleToDataSourceIndex(i)).Item("SB_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
+                                iGV2.GetDataRow(i).Item("SB_STANJE") = stanje
+                                iGV2.GetDataRow(i).Item("SB_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
 
                                 foundRow = True
                                 Exit For
@@ -810,8 +810,8 @@ Public Class EvidencijaSerBrForm
                             stanje = stanje + iGV2.GetRowCellValue(i, colSB_STANJE2)
                             iGV2.SetRowCellValue(i, colSB_STANJE2, stanje)
                             iGV2.SetRowCellValue(i, colSB_SIFRA2, GVSta.GetFocusedRowCellValue(colRMS_SIFRA))
-                            CType(GCSerBr2.DataSource, DataView).Table.Rows(iGV2.ViewRowHandleToDataSourceIndex(i)).Item("SB_STANJE") = stanje
-                            CType(GCSerBr2.DataSource, DataView).Table.Rows(iGV2.ViewRowHandleToDataSourceIndex(i)).Item("SB_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
+                            iGV2.GetDataRow(i).Item("SB_STANJE") = stanje
+                            iGV2.GetDataRow(i).Item("SB_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
 
                             foundRow = True
                             Exit For
@@ -922,10 +922,10 @@ Public Class EvidencijaSerBrForm
                     iGV2.SetRowCellValue(i, colSB_STANJE2, stanje)
                     iGV2.SetRowCellValue(i, colSB_SIFRA2, GVSta.GetFocusedRowCellValue(colRMS_SIFRA))
                     iGV2.SetRowCellValue(i, colSB_SERBR2, txtSerBrSerijski.Text)
-                    CType(GCSerBr2.DataSource, DataView).Table.Rows(iGV2.ViewRowHandleToDataSourceIndex(i)).Item("SB_STANJE") = stanje
-                    CType(GCSerBr2.DataSource, DataView).Table.Rows(iGV2.ViewRowHandleToDataSourceIndex(i)).Item("SB_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
+                    iGV2.GetDataRow(i).Item("SB_STANJE") = stanje
+                    iGV2.GetDataRow(i).Item("SB_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
 
-                    CType(GCSerBr2.DataSource, DataView).Table.Rows(iGV2.ViewRowHandleToDataSourceIndex(i)).Item("SB_SERBR") = txtSerBrSerijski.Text
+                    iGV2.GetDataRow(i).Item("SB_SERBR") = txtSerBrSerijski.Text
                     foundRow = True
                     Exit For
                 End If
@@ -944,8 +944,8 @@ Public Class EvidencijaSerBrForm
                         End If
                         iGV2.SetRowCellValue(i, colSB_STANJE2, stanje)
                         iGV2.SetRowCellValue(i, colSB_SIFRA2, GVSta.GetFocusedRowCellValue(colRMS_SIFRA))
-                        CType(GCSerBr2.DataSource, DataView).Table.Rows(iGV2.ViewRowHandleToDataSourceIndex(i)).Item("SB_STANJE") = stanje
-                        CType(GCSerBr2.DataSource, DataView).Table.Rows(iGV2.ViewRowHandleToDataSourceIndex(i)).Item("SB_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
+                        iGV2.GetDataRow(i).Item("SB_STANJE") = stanje
+                        iGV2.GetDataRow(i).Item("SB_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
 
                         foundRow = True
                         Exit For
@@ -957,8 +957,8 @@ Public Class EvidencijaSerBrForm
                     End If
                     iGV2.SetRowCellValue(i, colSB_STANJE2, stanje)
                     iGV2.SetRowCellValue(i, colSB_SIFRA2, GVSta.GetFocusedRowCellValue(colRMS_SIFRA))
-                    CType(GCSerBr2.DataSource, DataView).Table.Rows(iGV2.ViewRowHandleToDataSourceIndex(i)).Item("SB_STANJE") = stanje
-                    CType(GCSerBr2.DataSource, DataView).Table.Rows(iGV2.ViewRowHandleToDataSourceIndex(i)).Item("SB_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
+                    iGV2.GetDataRow(i).Item("SB_STANJE") = stanje
+                    iGV2.GetDataRow(i).Item("SB_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
 
                     foundRow = True
                     Exit For
@@ -1003,7 +1003,7 @@ Public Class EvidencijaSerBrForm
                     newStanje = gvSerBr1.GetRowCellValue(dodajRowIndex, colSB_STANJE) - Kolicina
                     gvSerBr1.SetRowCellValue(dodajRowIndex, colSB_STANJE, newStanje)
                 Else
-                    dtSerBr1.Rows.RemoveAt(gvSerBr1.GetDataSourceRowIndex(dodajRowIndex))
+                    dtSerBr1.Rows.Remove(gvSerBr1.GetDataRow(dodajRowIndex))
                 End If
             End If
         End If
@@ -1144,7 +1144,7 @@ Public Class EvidencijaSerBrForm
             newStanje = gvSerBr2.GetRowCellValue(vratiRowIndex, colSB_STANJE2) - Kolicina
             gvSerBr2.SetRowCellValue(vratiRowIndex, colSB_STANJE2, newStanje)
         Else
-            dtSerBr2.Rows.RemoveAt(gvSerBr2.GetDataSourceRowIndex(vratiRowIndex))
+            dtSerBr2.Rows.Remove(gvSerBr2.GetDataRow(vratiRowIndex))
         End If
         dtSerBr2.AcceptChanges()
         dtSerBr1.AcceptChanges()

@@ -137,4 +137,47 @@ Public Class JobsLicenca5Tests
         End Try
     End Sub
 
+    ' CipeleSlobodno, the same invoice: S-1 on A1's line, then S-2 typed twice on A2's (the second time adding to A2's own
+    ' row, which its line's list shows first): A1's line keeps S-1 with its 1.
+    <Fact>
+    Public Sub SerialTypedAgainOnTheSecondLineLeavesTheFirstLinesRow()
+        server.Stop()
+        server = New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, JobsUpitiTests.Podaci(), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        server.Start()
+        Dim staroRobno = GL_ROBNO
+        GL_ROBNO = 1
+        Try
+            JobsUpitiTests.Ucitaj()
+            JobsUpitiTests.Dokumenti()
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim fak = Otvori(Of FaktureForm)(f, f.rpVP, f.btnVPFakture)
+                Dim hf = fak.Handle
+                JobsPOSTests.Ucitana(fak)
+                Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1))
+                fak.cm_SerBr.PerformClick()
+                Dim s = f.MdiChildren.OfType(Of EvidencijaSerBrForm)().Single()
+                Dim he = s.Handle
+                JobsPOSTests.Ucitana(s)
+                Assert.True(SacekajDok(Function() s.GVSta.RowCount = 2 AndAlso JobsPOSTests.Polje(Of DataTable)(s, "dtSerBr2") IsNot Nothing))
+                Dim linija = Sub(sifra As String) s.GVSta.FocusedRowHandle = s.GVSta.LocateByValue(0, s.colRMS_SIFRA, sifra)
+                JobsLicencaTests.SaLicencom("CipeleSlobodno",
+                    Sub()
+                        For Each par In {({"A1", "S-1"}), ({"A2", "S-2"}), ({"A2", "S-2"})}
+                            linija(par(0))
+                            s.ceSerBrKol.EditValue = 1D
+                            JobsPOSTests.Unesi(s.txtSerBrSerijski, par(1))
+                            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(s.btnSerBrPrenesi)))
+                        Next
+                    End Sub)
+                linija("A1")
+                Assert.Equal({"S-1|1"}, Enumerable.Range(0, s.gvSerBr2.RowCount).Select(Function(i) CStr(s.gvSerBr2.GetRowCellValue(i, "SB_SERBR")) & "|" & CDec(s.gvSerBr2.GetRowCellValue(i, "SB_STANJE")).ToString("0")).ToArray())
+                ZatvoriPoruke(Sub() s.Close())
+                ZatvoriPoruke(Sub() fak.Close())
+            End Using
+        Finally
+            GL_ROBNO = staroRobno
+        End Try
+    End Sub
+
 End Class
