@@ -127,7 +127,7 @@ Public Class CRMVrstaDokumentaForm
         dt.Rows.Add(dr)
         dr = dt.NewRow
         dr.Item("VM") = VrsteDokumenata.MaloprodajneNivelacije
-        dr.Item("DM") = LR(464, -1)
+        dr.Item("DM") = LR(1320, -1)
         dt.Rows.Add(dr)
         'inventura
         dr = dt.NewRow

@@ -221,6 +221,21 @@ Public Class JobsAlati2Tests
         End Try
     End Sub
 
+    ' The same journal's list of kinds names the retail price change as the price change screen does, not as the
+    ' wholesale calculations.
+    <Fact>
+    Public Sub CrmJournalNamesThePriceChangeKindApartFromWholesaleCalculations()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim z = JobsAlatiTests.Pokreni(Of CRMVrstaDokumentaForm)(f, f.rpALATI, f.ALCRMZurnal)
+            Dim vrste = CType(z.cboVrstaDokumenta.Properties.DataSource, DataTable)
+            Dim naziv = Function(v As VrsteDokumenata) CStr(vrste.Select("VM = " & CShort(v))(0)("DM"))
+            Assert.Equal(LR(1320, -1), naziv(VrsteDokumenata.MaloprodajneNivelacije))
+            Assert.NotEqual(naziv(VrsteDokumenata.VeleprodajneKalkulacije), naziv(VrsteDokumenata.MaloprodajneNivelacije))
+            Klik(z.btnIzlaz)
+        End Using
+    End Sub
+
     ' The contract templates (ALUgovoriTemplate -> UgovoriTemplateForm; Novi/Izmjeni -> UgovoriTemplateSingle): a template
     ' without its text is refused; an employment contract (kind 0) and a restricted annex (kind 1) are saved and listed
     ' with their kind's name; the annex opens again with its kind, flag and text; the employment contract is deleted (yes)
