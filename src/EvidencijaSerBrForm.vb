@@ -912,10 +912,10 @@ Public Class EvidencijaSerBrForm
             If myTIP = 3 Then
                 'ako se prenosi kolicina po roku, provjerava se za rok, ne betz
                 If CDate(iGV2.GetRowCellValue(i, colSB_ROK2)) = rokTrajanja Then
-                    ' A new entry adds to a matching row. When editing a clicked row, the matching
+                    ' A new entry adds its Kolicina to a matching row. When editing a clicked row, the matching
                     ' row's quantity is replaced by Kolicina instead.
                     If isNew Then
-                        stanje = stanje + iGV2.GetRowCellValue(i, colSB_STANJE2)
+                        stanje = Kolicina + iGV2.GetRowCellValue(i, colSB_STANJE2)
                     Else
                         stanje = Kolicina
                     End If
@@ -938,7 +938,7 @@ Public Class EvidencijaSerBrForm
                             Continue For
                         End If
                         If isNew Then
-                            stanje = stanje + iGV2.GetRowCellValue(i, colSB_STANJE2)
+                            stanje = Kolicina + iGV2.GetRowCellValue(i, colSB_STANJE2)
                         Else
                             stanje = Kolicina
                         End If
@@ -951,7 +951,7 @@ Public Class EvidencijaSerBrForm
                         Exit For
                     End If
                     If isNew Then
-                        stanje = stanje + iGV2.GetRowCellValue(i, colSB_STANJE2)
+                        stanje = Kolicina + iGV2.GetRowCellValue(i, colSB_STANJE2)
                     Else
                         stanje = Kolicina
                     End If

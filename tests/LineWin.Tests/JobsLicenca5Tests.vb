@@ -138,7 +138,7 @@ Public Class JobsLicenca5Tests
     End Sub
 
     ' CipeleSlobodno, the same invoice: S-1 on A1's line, then S-2 typed twice on A2's (the second time adding to A2's own
-    ' row, which its line's list shows first): A1's line keeps S-1 with its 1.
+    ' row, which its line's list shows first): A2's row holds the 2 typed, and A1's line keeps S-1 with its 1.
     <Fact>
     Public Sub SerialTypedAgainOnTheSecondLineLeavesTheFirstLinesRow()
         server.Stop()
@@ -170,8 +170,10 @@ Public Class JobsLicenca5Tests
                             Assert.Equal(0, ZatvoriPoruke(Sub() Klik(s.btnSerBrPrenesi)))
                         Next
                     End Sub)
+                Dim redovi = Function() Enumerable.Range(0, s.gvSerBr2.RowCount).Select(Function(i) CStr(s.gvSerBr2.GetRowCellValue(i, "SB_SERBR")) & "|" & CDec(s.gvSerBr2.GetRowCellValue(i, "SB_STANJE")).ToString("0")).ToArray()
+                Assert.Equal({"S-2|2"}, redovi())
                 linija("A1")
-                Assert.Equal({"S-1|1"}, Enumerable.Range(0, s.gvSerBr2.RowCount).Select(Function(i) CStr(s.gvSerBr2.GetRowCellValue(i, "SB_SERBR")) & "|" & CDec(s.gvSerBr2.GetRowCellValue(i, "SB_STANJE")).ToString("0")).ToArray())
+                Assert.Equal({"S-1|1"}, redovi())
                 ZatvoriPoruke(Sub() s.Close())
                 ZatvoriPoruke(Sub() fak.Close())
             End Using
