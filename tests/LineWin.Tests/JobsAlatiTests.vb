@@ -329,7 +329,7 @@ Public Class JobsAlatiTests
             u.GVSta.OptionsSelection.MultiSelect = True
             u.GVSta.SelectRow(0)
             u.GVSta.SelectRow(1)
-            Assert.Equal(1, Odgovori(Sub() GetType(DevExpress.XtraGrid.Views.Base.BaseView).GetMethod("OnHostKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.FlattenHierarchy).Invoke(u.GVSta, New Object() {New KeyEventArgs(Keys.Delete)})).Count)
+            Assert.Equal(1, Odgovori(Sub() JobsDokumenti2Tests.Tipka(u.GVSta, Keys.Delete)).Count)
             Assert.Equal(0, u.GVSta.RowCount)
             Assert.Equal(0, classServisiRM.Tenderi_PopulateGridSta(id).Rows.Count)
             u.Close()

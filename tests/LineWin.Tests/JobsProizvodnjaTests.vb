@@ -267,7 +267,7 @@ Public Class JobsProizvodnjaTests
             r.GVZag.OptionsSelection.MultiSelect = True
             r.GVZag.SelectRow(0)
             r.GVZag.SelectRow(1)
-            Assert.Equal(1, JobsAlatiTests.Odgovori(Sub() GetType(DevExpress.XtraGrid.Views.Base.BaseView).GetMethod("OnHostKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.FlattenHierarchy).Invoke(r.GVZag, New Object() {New KeyEventArgs(Keys.Delete)})).Count)
+            Assert.Equal(1, JobsAlatiTests.Odgovori(Sub() JobsDokumenti2Tests.Tipka(r.GVZag, Keys.Delete)).Count)
             Assert.Equal(0, r.GVZag.RowCount)
             ZatvoriPoruke(Sub() r.Close())
         End Using
