@@ -562,7 +562,7 @@ Public Class classTabCO
         Dim request As Net.HttpWebRequest = Nothing
         ' The coupon number is appended unchanged, so unlike the receipt numbers any slash in it
         ' stays in the path.
-        Dim adresa As String = tabCOServer + KuponInfoURL + skeniraniUserQR + "/" + brojKupona
+        Dim adresa As String = tabCOServer + ApiVer + KuponInfoURL + skeniraniUserQR + "/" + brojKupona
         Dim uspjehPrijava = False
 
         Try
