@@ -159,7 +159,13 @@ Public Class classTabCO
 
         If uspjehPrijava = True Then
             If request IsNot Nothing Then
-                request.GetRequestStream().Close()
+                ' After the reply Mono refuses the request stream (.NET too for a DELETE); that must
+                ' not fail a call that has already been answered.
+                Try
+                    request.GetRequestStream().Close()
+                Catch ex As Exception
+
+                End Try
             End If
 
         End If
@@ -284,7 +290,13 @@ Public Class classTabCO
 
         If uspjehPrijava = True Then
             If request IsNot Nothing Then
-                request.GetRequestStream().Close()
+                ' After the reply Mono refuses the request stream (.NET too for a DELETE); that must
+                ' not fail a call that has already been answered.
+                Try
+                    request.GetRequestStream().Close()
+                Catch ex As Exception
+
+                End Try
             End If
 
         End If
@@ -384,7 +396,13 @@ Public Class classTabCO
 
         If uspjehPrijava = True Then
             If request IsNot Nothing Then
-                request.GetRequestStream().Close()
+                ' After the reply Mono refuses the request stream (.NET too for a DELETE); that must
+                ' not fail a call that has already been answered.
+                Try
+                    request.GetRequestStream().Close()
+                Catch ex As Exception
+
+                End Try
             End If
 
         End If
@@ -467,7 +485,13 @@ Public Class classTabCO
 
         If uspjehPrijava = True Then
             If request IsNot Nothing Then
-                request.GetRequestStream().Close()
+                ' After the reply Mono refuses the request stream (.NET too for a DELETE); that must
+                ' not fail a call that has already been answered.
+                Try
+                    request.GetRequestStream().Close()
+                Catch ex As Exception
+
+                End Try
             End If
 
         End If
