@@ -25,8 +25,9 @@ Partial Public Class CjenDobavBeldeliaForm
         populate_M.moj_d2 = FMDT(Now(), DateFormat.ShortDate)
 
         populate_M.myClassServisiRM = New classServisiRM(Me, "Prodaja_Stanja", Name)
-        ' Both loaders store their thread in populateThread, so the field only holds the most
-        ' recently started one. Background threads do not keep the process alive on exit.
+        ' The load still running for the article focused before is stopped, so its late answer
+        ' cannot fill the grid over this one's. Background threads do not keep the process alive on exit.
+        If populateThread IsNot Nothing AndAlso populateThread.IsAlive Then populateThread.Abort()
         populateThread = New Thread(AddressOf populate_M.Puni) With {
             .IsBackground = True,
             .Name = "Prodaja_StanjaThread"
@@ -64,12 +65,13 @@ Partial Public Class CjenDobavBeldeliaForm
 
         populate_M.moj_SifraArtikla = ZaSifru
         populate_M.myClassServisiRM = New classServisiRM(Me, "Nabavka", Name)
-        populateThread = New Thread(AddressOf populate_M.Puni) With {
+        If nabavkaThread IsNot Nothing AndAlso nabavkaThread.IsAlive Then nabavkaThread.Abort()
+        nabavkaThread = New Thread(AddressOf populate_M.Puni) With {
             .IsBackground = True,
             .Name = "NabavkaThread"
         }
 
-        populateThread.Start()
+        nabavkaThread.Start()
     End Sub
 
     ''' <summary>

@@ -120,5 +120,6 @@ Partial Public Class CjenDobavBeldeliaForm
     ''' to be marshalled to the UI thread. The field is Nothing until a thread is assigned.
     ''' </summary>
     Private populateThread As Thread
+    Private nabavkaThread As Thread
 
 End Class

@@ -312,6 +312,64 @@ Public Class JobsRobno2Tests
         End Try
     End Sub
 
+    ' The same screen: A2 is focused while the network is slow for one of its two questions (held until A1's are
+    ' answered), then A1; when A2's answer comes late, the info still shows A1's stock and purchases.
+    <Fact>
+    Public Sub SupplierPriceListsKeepTheFocusedArticlesInfoWhenAnEarlierArticlesAnswerComesLate()
+        Dim kljuc = FirmaSettingsEnum.CD_.ToString & "LokalniCjenovnik"
+        FirmaSettings.Add(New classFirmaSettings With {.Naziv = kljuc, .Value1 = "2", .Value2 = "", .uBazi = 0}, kljuc)
+        ' A connection to the server for the forwarding below, besides the two the program's questions may take.
+        Dim spojevi = Net.ServicePointManager.FindServicePoint(New Uri(CloudBaseAddress()))
+        spojevi.ConnectionLimit += 1
+        Try
+            Using f As New MainForm, l As New Net.HttpListener
+                Dim h = f.Handle
+                JobsInventureTests.Kalkulacija(f)
+                Dim d = JobsAlatiTests.Pokreni(Of CjenDobavBeldeliaForm)(f, f.rpALATI, f.ALCjeneDobavljaca)
+                Assert.True(SacekajDok(Function() d.gvCijene.RowCount = 2))
+                ' The article of the sales-and-stock grid and the NC of the purchases grid.
+                Dim tabela = Function(g As DevExpress.XtraGrid.GridControl) TryCast(g.DataSource, DataTable)
+                Dim prikaz = Function() If(tabela(d.GCArtikalInfo)?.Rows.Count = 1, CStr(tabela(d.GCArtikalInfo).Rows(0)("ART_SIFRA")), "") & " " &
+                                        If(tabela(d.GCNabavka)?.Rows.Count = 1, CDec(tabela(d.GCNabavka).Rows(0)("RMS_NC")).ToString("0.00"), "")
+                ' A question taken by a listener of the service's own address is put to the server and its answer handed back.
+                Dim proslijedi = Sub(z As Net.HttpListenerContext)
+                                     Using w As New Net.WebClient
+                                         w.Headers("SOAPAction") = z.Request.Headers("SOAPAction")
+                                         w.Headers("Content-Type") = z.Request.ContentType
+                                         Dim odgovor = w.UploadData(z.Request.Url, New BinaryReader(z.Request.InputStream).ReadBytes(CInt(z.Request.ContentLength64)))
+                                         Try
+                                             z.Response.ContentType = w.ResponseHeaders("Content-Type")
+                                             z.Response.OutputStream.Write(odgovor, 0, odgovor.Length)
+                                             z.Response.Close()
+                                         Catch ex As Exception When TypeOf ex Is IOException OrElse TypeOf ex Is ObjectDisposedException
+                                             ' The question was given up (its caller hung up).
+                                         End Try
+                                     End Using
+                                 End Sub
+                d.gvCijene.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle
+                Dim adresa = Get_BL_Service_URI("CloudRMServisi") & "/"
+                l.Prefixes.Add(adresa)
+                l.Start()
+                Dim prvi = l.GetContextAsync()
+                d.gvCijene.FocusedRowHandle = d.gvCijene.LocateByValue(0, d.colSKC_SIFRA, "A2")
+                Assert.True(SacekajDok(Function() prvi.IsCompleted))
+                Dim drugi = l.GetContextAsync()
+                Assert.True(SacekajDok(Function() drugi.IsCompleted))
+                l.Prefixes.Remove(adresa)
+                proslijedi(drugi.Result)
+                d.gvCijene.FocusedRowHandle = d.gvCijene.LocateByValue(0, d.colSKC_SIFRA, "A1")
+                Assert.True(SacekajDok(Function() prikaz() = "A1 1.20"))
+                proslijedi(prvi.Result)
+                Sacekaj()
+                Assert.Equal("A1 1.20", prikaz())
+                d.Close()
+            End Using
+        Finally
+            spojevi.ConnectionLimit -= 1
+            FirmaSettings.Remove(kljuc)
+        End Try
+    End Sub
+
     ' btnMPPomDok, the stock's spread (PomocniDokumentiRasporedPRI) from store 2: its stock A1 10 and A2 20; 4 of A1 to
     ' warehouse 1 saved makes the transfer, after which the store's stock shows A1 6.
     <Fact>
