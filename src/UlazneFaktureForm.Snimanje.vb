@@ -172,14 +172,16 @@ Partial Public Class UlazneFaktureForm
         ds.Tables.Add(dtSta.Copy)
 
         Try
-            ' The service returns the header ID, which replaces ZagID; a non-empty message or -1
-            ' means the save failed and the local list is left unchanged.
-            ZagID = cloudClient.UF_Snimi(gFirmaGUID, ZagID, lblBrojKalk.Text, deDatum.EditValue, txtBrojRacuna.Text, txtDobavljac.Text, ceIznosSaPDV.EditValue, cePDVDa.EditValue, cePDVNe.EditValue, txtObrJed.Text, deDPO.EditValue, ds, isNew, txtOznaka.Text, myNaruzba, message)
+            ' The service returns the header ID, which replaces ZagID once the save worked; a
+            ' non-empty message or -1 means the save failed and ZagID and the local list are left
+            ' unchanged.
+            Dim noviZagID As Integer = cloudClient.UF_Snimi(gFirmaGUID, ZagID, lblBrojKalk.Text, deDatum.EditValue, txtBrojRacuna.Text, txtDobavljac.Text, ceIznosSaPDV.EditValue, cePDVDa.EditValue, cePDVNe.EditValue, txtObrJed.Text, deDPO.EditValue, ds, isNew, txtOznaka.Text, myNaruzba, message)
             cloudClient.Close()
-            If Not String.IsNullOrEmpty(message) OrElse ZagID = -1 Then
+            If Not String.IsNullOrEmpty(message) OrElse noviZagID = -1 Then
                 WarningMessage(message)
                 Return
             End If
+            ZagID = noviZagID
 
             Dim dr As DataRow
 
