@@ -276,7 +276,7 @@ Partial Public Class ReversiForm
         With gView
             .BeginUpdate()
 
-            Dim myColumn As GridColumn = gView.Columns("RMS_SIFRA")
+            Dim myColumn As GridColumn = gView.Columns("RES_SIFRA")
 
             Try
                 rowHandle = gView.LocateByValue(rowHandle, myColumn, myArtikalStruktura.Sifra)
@@ -312,6 +312,7 @@ Partial Public Class ReversiForm
                 If odgovor = ENUM_YES_NO.NO Then
                     _Txt.EditValue = String.Empty
                     e.Cancel = True
+                    Exit Sub
                 End If
             End If
 

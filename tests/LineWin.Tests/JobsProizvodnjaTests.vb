@@ -245,6 +245,33 @@ Public Class JobsProizvodnjaTests
         End Using
     End Sub
 
+    ' A reversal's line A1 saved; A1 typed again on a new line asks about the duplicate, and the answer no leaves the
+    ' code empty, with the focus kept in it.
+    <Fact>
+    Public Sub ReversDuplicateCodeAnsweredNoLeavesTheCodeEmpty()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim r = Otvori(Of ReversiForm)(f, f.rpPRO, f.btnPROReversi)
+            Ucitana(r)
+            Assert.True(Ucitan(r))
+            ZatvoriPoruke(Sub() Klik(r.btnNovoZaglavlje))
+            Assert.True(Ucitan(r))
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(r.btnSnimiZag)))
+            Assert.True(SacekajDok(Function() r.GVZag.RowCount = 1 AndAlso CInt(r.GVZag.GetFocusedRowCellValue(r.colREZ_ID)) > 0))
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(r.btnNovaStavka)))
+            Assert.Equal(0, Unesi(r.txtSifra, "A1"))
+            If r.txtSifraOpis.Text = "" Then r.txtSifraOpis.Text = "A1"
+            r.ceIzlaz.EditValue = 4D
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(r.btnSnimiSta)))
+            Assert.True(SacekajDok(Function() r.GVSta.RowCount = 1 AndAlso CInt(r.GVSta.GetRowCellValue(0, r.colRES_ID)) > 0))
+            ' (the question closed: no)
+            Assert.Equal(-1, Unesi(r.txtSifra, "A1"))
+            Assert.Equal("", r.txtSifra.Text)
+            ZatvoriPoruke(Sub() Klik(r.btnOtkaziSta))
+            ZatvoriPoruke(Sub() r.Close())
+        End Using
+    End Sub
+
     ' Two reversals deleted together: the journal chosen again in the year box (after a year's archive; the list deletes
     ' only there), both selected in the list (with the grid's multiple selection) and the Delete key's question answered
     ' yes; the list shows neither. (The stand-in keeps no delete of a reversal, so a reload would still list them.)
