@@ -33,8 +33,9 @@ Public Class UprosjecenjeNC
         PopulateNalozi()
         PopulateGrid()
         myLoading = False
-        ' Saving from this screen is reached through the option menu. The button and both update
-        ' checkboxes are hidden after load.
+        ' Saving from this screen is reached through the option menu's Multi knjiženje (a count of
+        ' 0 posts the focused order alone). The button and both update checkboxes are hidden after
+        ' load.
         btnSave.Visible = False
         cbAzuzirajVPC.Visible = False
         cbAzurirajNC.Visible = False
@@ -305,6 +306,16 @@ Public Class UprosjecenjeNC
         row = dtOpcije.NewRow
         row.Item("ID") = 2
         row.Item("Naziv") = LR(138, -1)
+        dtOpcije.Rows.Add(row)
+
+        row = dtOpcije.NewRow
+        row.Item("ID") = 3
+        row.Item("Naziv") = "Ažuriraj NC u cjenovnicima"
+        dtOpcije.Rows.Add(row)
+
+        row = dtOpcije.NewRow
+        row.Item("ID") = 4
+        row.Item("Naziv") = "Multi knjiženje"
         dtOpcije.Rows.Add(row)
 
         cboOpcije.Properties.DataSource = dtOpcije

@@ -73,6 +73,40 @@ Public Class JobsAlati3Tests
                               End Sub)
     End Sub
 
+    ' The same control's corrected NC posted from its options: A1's new NC typed as 9, the option Multi knjiženje picked
+    ' from the list (the InputBox's count answered 0: the focused order alone); the screen opened again lists A1 at NC 9.
+    <Fact>
+    Public Sub PurchasePriceControlPostsTheNewNcFromItsOptions()
+        SProknjizenomFakturom(Sub(f)
+                                  Dim u = JobsAlatiTests.Pokreni(Of UprosjecenjeNC)(f, f.rpALATI, f.ALKontole_UprisjecenjeNC)
+                                  u.cbSviNalozi.Checked = True
+                                  u.cbSveStavke.Checked = True
+                                  u.GView.SetRowCellValue(u.GView.LocateByValue(0, u.colSifra, "A1"), u.colNovaNC, 9D)
+                                  Using t As New Timer With {.Interval = 100}
+                                      AddHandler t.Tick, Sub()
+                                                             Dim m = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal)
+                                                             If m Is Nothing Then Return
+                                                             Dim sve As Func(Of Control, IEnumerable(Of Control)) = Nothing
+                                                             sve = Function(c) c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(sve(x)))
+                                                             Dim tb = sve(m).OfType(Of TextBox)().FirstOrDefault()
+                                                             Dim ok = sve(m).OfType(Of Button)().FirstOrDefault(Function(x) x.DialogResult = DialogResult.OK OrElse x.Text.Replace("&", "").ToUpper() = "OK")
+                                                             If tb Is Nothing OrElse ok Is Nothing Then m.Close() : Return
+                                                             tb.Text = "0"
+                                                             ok.PerformClick()
+                                                         End Sub
+                                      t.Start()
+                                      u.cboOpcije.ItemIndex = 4
+                                      t.Stop()
+                                  End Using
+                                  u.Close()
+                                  u = JobsAlatiTests.Pokreni(Of UprosjecenjeNC)(f, f.rpALATI, f.ALKontole_UprisjecenjeNC)
+                                  u.cbSviNalozi.Checked = True
+                                  u.cbSveStavke.Checked = True
+                                  Assert.Equal({"A1|9.00", "A2|4.00"}, Redovi(u.GControl.DataSource, "RMS_SIFRA", "RMS_NC"))
+                                  u.Close()
+                              End Sub)
+    End Sub
+
     ' The control of goods against the ledger (ALKontole -> ALKontroleRM_GK -> AL_KontrolaRMGK): the year's orders give
     ' 10-2 with the buyer's account balanced against the invoice's gross; January shows nothing, this month the order;
     ' its details (AL_KontrolaRMGK2) list the order's three ledger lines and its invoice with the value out.
