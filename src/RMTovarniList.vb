@@ -21,12 +21,12 @@ Public Class RMTovarniList
         Dim Artikal As classArtikal
         Dim MasaBruto, MasaNeto As Decimal
 
-        ' Each row adds its article's weights once, so rows with the same SIFRA count that article
-        ' again.
+        ' Each row adds its article's weights times its quantity KOL, so rows with the same SIFRA
+        ' count that article again.
         For i As Integer = 0 To DT.Rows.Count - 1
             Artikal = New classArtikal(CStr(DT.Rows(i)("SIFRA")))
-            MasaBruto += Artikal.MasaBruto
-            MasaNeto += Artikal.MasaNeto
+            MasaBruto += Artikal.MasaBruto * NullToNula(DT.Rows(i)("KOL"))
+            MasaNeto += Artikal.MasaNeto * NullToNula(DT.Rows(i)("KOL"))
             Artikal.Dispose()
         Next
 

@@ -430,4 +430,24 @@ Public Class JobsIspisTests
         Assert.Equal(Enumerable.Range(1, 120).Select(Function(i) CStr(i)).ToArray(), Redovi(r.Pages).Where(Function(x) x.Any(Function(c) c.StartsWith("Mlijeko"))).Select(Function(x) x(0)).ToArray())
     End Sub
 
+    ' A transfer's waybill (PrijenosniceForm's waybill item, RMTovarniList) of A1 (gross 2, net 1.5 a unit) 3 times and A2
+    ' (no weight) once: its weights are A1's times its quantity, gross 6 and net 4.5.
+    <Fact>
+    Public Sub WaybillWeighsEveryUnitOfItsLines()
+        Pokreni(JobsAlatiTests.Podaci())
+        JobsAlatiTests.Sifre()
+        Dim a1 = classArtikal.cacheArtikli.Rows.Find("A1")
+        Dim staro = {a1("ART_MASABRUTO"), a1("ART_MASA")}
+        a1("ART_MASABRUTO") = 2D : a1("ART_MASA") = 1.5D
+        Try
+            Dim dt As New DataTable("DT")
+            dt.Columns.Add("SIFRA") : dt.Columns.Add("NAZIV") : dt.Columns.Add("JM") : dt.Columns.Add("KOL", GetType(Decimal))
+            dt.Rows.Add("A1", "Mlijeko", "l", 3D) : dt.Rows.Add("A2", "Hljeb", "kom", 1D)
+            Dim r As New RMTovarniList("", "1", CStr(Today), "", "", "", "", dt)
+            Assert.Equal({CStr(6D), CStr(4.5D)}, {r.txtMasaBruto.Text, r.txtMasaNeto.Text})
+        Finally
+            a1("ART_MASABRUTO") = staro(0) : a1("ART_MASA") = staro(1)
+        End Try
+    End Sub
+
 End Class
