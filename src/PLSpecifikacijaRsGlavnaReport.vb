@@ -89,6 +89,12 @@ Partial Public Class PLSpecifikacijaRSGlavnaReport
 
         txtBrojLica.Text = BrojLica
         txtBrojZaposlenih.Text = BrojLica
+        ' Both counts are the paid persons (RS_DL1 rows) of each municipality's form, the OPCINA
+        ' group, counted as the group prints.
+        For Each broj In {txtBrojLica, txtBrojZaposlenih}
+            broj.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "RS_DL1.RBR")})
+            broj.Summary = New DevExpress.XtraReports.UI.XRSummary With {.Running = DevExpress.XtraReports.UI.SummaryRunning.Group, .Func = DevExpress.XtraReports.UI.SummaryFunc.Count}
+        Next
         txtOvlastena.Text = GetFirma.Direktor
         Dim mjStr, danStr As String
         ' With MJESEC = 803, mjStr is "03", the From value is "0103" and the To value is "3103"

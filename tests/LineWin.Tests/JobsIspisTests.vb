@@ -450,4 +450,21 @@ Public Class JobsIspisTests
         End Try
     End Sub
 
+    ' The RS specification DL1 (PLSpecifikacijaRSGlavnaReport, the payroll reports' DL1), a form a municipality (its OPCINA
+    ' group) of three paid persons, two in municipality 1 and one in 2: each form's count of persons and of employees is its own.
+    <Fact>
+    Public Sub RsSpecificationCountsThePersonsOfEachMunicipality()
+        Pokreni(JobsAlatiTests.Podaci())
+        Dim r As PLSpecifikacijaRSGlavnaReport = Nothing
+        ZatvoriPoruke(Sub() r = New PLSpecifikacijaRSGlavnaReport("DL1", 1, 803S, 2026S, 0S, ""))
+        r.PlateDataSet1.Tables.Clear()
+        r.PlateDataSet1.Tables.Add(ScreensCServer.T("RS_DL1", {"RBR", "OPCINA", "IME", "JIB"}, {1, "1", "Ana", "1"}, {2, "1", "Ivo", "2"}, {3, "2", "Eva", "3"}))
+        Dim lica As New List(Of String), zaposleni As New List(Of String)
+        AddHandler r.txtBrojLica.BeforePrint, Sub(x, e) lica.Add(r.txtBrojLica.Text)
+        AddHandler r.txtBrojZaposlenih.BeforePrint, Sub(x, e) zaposleni.Add(r.txtBrojZaposlenih.Text)
+        r.CreateDocument()
+        Assert.Equal({"2", "1"}, lica)
+        Assert.Equal({"2", "1"}, zaposleni)
+    End Sub
+
 End Class
