@@ -55,12 +55,12 @@ Partial Public Class InventuraForm
         Using sr As New StreamReader(ImeFajla)
             While sr.EndOfStream = False
                 Linija = sr.ReadLine()
-                ' Header and empty lines are skipped. Any other line needs at least one ';', or
-                ' vrstice(1) does not exist.
+                ' Header lines and lines without a ';' (empty, blank, or a code alone: no difference,
+                ' as for a code absent from the file) are skipped, so vrstice(1) exists.
                 If Linija.StartsWith("SIFRA;") Then
                     Continue While
                 End If
-                If Linija = "" Then
+                If Not Linija.Contains(";") Then
                     Continue While
                 End If
 

@@ -291,4 +291,29 @@ Public Class JobsDokumentiTests
         Return napravljen
     End Function
 
+    ' The stock-taking's differences from a CSV file (ImportCSV, the file btnImportRazlikeCSV picks): a blank line and a
+    ' line of a code alone (no ';', no difference) are passed over, and A1's difference 3 reaches its line.
+    <Fact>
+    Public Sub InventuraImportPassesOverLinesWithoutASeparator()
+        Dim csv = Path.Combine(Path.GetTempPath(), "InvRazlike_" & Guid.NewGuid().ToString("N") & ".csv")
+        File.WriteAllLines(csv, {"SIFRA;RAZLIKA", "A1;3", "   ", "A2"})
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim n = Otvorena(Of InventuraForm)(f, f.rpVP, f.btnVPInventura)
+            Assert.True(SacekajDok(Function() n.GCZag.DataSource IsNot Nothing))
+            Assert.True(NoviNaServeru(Sub() Klik(n.btnNovoZaglavlje), 0, ""))
+            Assert.True(SacekajDok(Function() n.GVZag.RowCount = 1))
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(n.btnNovaStavka)))
+            Assert.Equal(0, Unesi(n.txtSifra, "A1"))
+            n.ceInvStanje.EditValue = 5D
+            Assert.Equal(0, Unesi(n.ceInvStanje, "5"))
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(n.btnSnimiSta)))
+            Assert.True(SacekajDok(Function() n.GVSta.RowCount = 1) AndAlso SacekajStavke(n.GVSta))
+            ZatvoriPoruke(Sub() Klik(n.btnOtkaziSta))
+            Assert.Equal(0, ZatvoriPoruke(Sub() GetType(InventuraForm).GetMethod("ImportCSV", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(n, New Object() {csv})))
+            Assert.True(SacekajDok(Function() n.GVSta.RowCount = 1 AndAlso Convert.ToString(n.GVSta.GetRowCellValue(0, "RMS_ULAZ")) = "3"))
+            ZatvoriPoruke(Sub() n.Close())
+        End Using
+    End Sub
+
 End Class
