@@ -139,9 +139,10 @@ Partial Public Class OstaliForm
 
         End If
 
-        ' Below Read, every editing and service action is off. Read and ReadUpdateInsert turn off
-        ' the same three buttons. ReadUpdate leaves the first pass unchanged.
-        If GetUser.UserRights(gFirmaGUID).OstaliDokumenti < modConstants.OperationRightsEnum.Read Then
+        ' The rights are PravaKorisnika's. Below Novi (read only), every editing and service action
+        ' is off. Novi and Novi_Brisanje turn off the same three buttons. Novi_Izmjena leaves the
+        ' first pass unchanged.
+        If GetUser.UserRights(gFirmaGUID).OstaliDokumenti < PravaKorisnika.Novi Then
             btnNovoZaglavlje.Enabled = False
             btnIzmjeniZaglavlje.Enabled = False
 
@@ -154,14 +155,14 @@ Partial Public Class OstaliForm
             btnServisTransformacija.Enabled = False
             btnRevalorizacija.Enabled = False
             btnOdLagera.Enabled = False
-        ElseIf GetUser.UserRights(gFirmaGUID).OstaliDokumenti = modConstants.OperationRightsEnum.Read Then
+        ElseIf GetUser.UserRights(gFirmaGUID).OstaliDokumenti = PravaKorisnika.Novi Then
             btnIzmjeniZaglavlje.Enabled = False
             btnIzmjeniStavku.Enabled = False
 
             btnServisRascjepaDefinicija.Enabled = False
-        ElseIf GetUser.UserRights(gFirmaGUID).OstaliDokumenti = OperationRightsEnum.ReadUpdate Then
+        ElseIf GetUser.UserRights(gFirmaGUID).OstaliDokumenti = PravaKorisnika.Novi_Izmjena Then
 
-        ElseIf GetUser.UserRights(gFirmaGUID).OstaliDokumenti = OperationRightsEnum.ReadUpdateInsert Then
+        ElseIf GetUser.UserRights(gFirmaGUID).OstaliDokumenti = PravaKorisnika.Novi_Brisanje Then
             btnIzmjeniZaglavlje.Enabled = False
             btnIzmjeniStavku.Enabled = False
 

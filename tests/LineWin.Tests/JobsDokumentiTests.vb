@@ -316,4 +316,38 @@ Public Class JobsDokumentiTests
         End Using
     End Sub
 
+    ' A user with the right only to read the other documents (OstaliDokumenti 1) gets no new header, new line or copy on
+    ' a screen with a document; one who may add and change (3) may change it.
+    <Fact>
+    Public Sub OstaliDokumentOffersAReadOnlyUserNothingThatChangesIt()
+        Dim prava = GetUser.UserRights(gFirmaGUID)
+        Dim staro = prava.OstaliDokumenti
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim o = Otvorena(Of OstaliForm)(f, f.rpVP, f.btnVPOstaliDokumenti)
+            Assert.True(SacekajDok(Function() o.GCZag.DataSource IsNot Nothing AndAlso o.btnNovoZaglavlje.Enabled))
+            Klik(o.btnNovoZaglavlje)
+            o.txtBroj.Text = "1"
+            o.deDatum.EditValue = Today
+            o.txtTipDok.Text = "Zapisnik 3"
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(o.btnSnimiZag)))
+            Assert.True(SacekajDok(Function() o.GVZag.RowCount = 1 AndAlso CInt(o.GVZag.GetFocusedRowCellValue(o.colRMZ_ID)) > 0))
+            ZatvoriPoruke(Sub() o.Close())
+            o = Otvorena(Of OstaliForm)(f, f.rpVP, f.btnVPOstaliDokumenti)
+            Assert.True(SacekajDok(Function() o.GVZag.RowCount = 1 AndAlso o.btnIzmjeniZaglavlje.Enabled))
+            Dim dugmad = GetType(OstaliForm).GetMethod("ButtonsEnabled", BindingFlags.NonPublic Or BindingFlags.Instance)
+            Try
+                prava.OstaliDokumenti = 1
+                dugmad.Invoke(o, Nothing)
+                Assert.False(o.btnNovoZaglavlje.Enabled OrElse o.btnNovaStavka.Enabled OrElse o.btnServisKopiranjeDokumenta.Enabled OrElse o.btnIzmjeniZaglavlje.Enabled)
+                prava.OstaliDokumenti = 3
+                dugmad.Invoke(o, Nothing)
+                Assert.True(o.btnIzmjeniZaglavlje.Enabled AndAlso o.btnNovaStavka.Enabled)
+            Finally
+                prava.OstaliDokumenti = staro
+            End Try
+            ZatvoriPoruke(Sub() o.Close())
+        End Using
+    End Sub
+
 End Class
