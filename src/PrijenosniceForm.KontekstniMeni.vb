@@ -335,15 +335,15 @@ Partial Public Class PrijenosniceForm
 
     End Sub
     ''' <summary>
-    ''' This number is stored on the parent document (RMZ_OTAC_ID) and shown in RMZ_TKM2, although
-    ''' the prompt's starting value is read from RMZ_TKM.
+    ''' This number is stored on the parent document (RMZ_OTAC_ID) and shown in RMZ_TKM2, from
+    ''' which the prompt's starting value is read.
     ''' </summary>
     Private Sub cm_TKM_Click(sender As Object, e As EventArgs) Handles cm_TKM.Click
 
         Dim tmpTKM As String
         Dim txtTKMPolazno As String = ""
 
-        txtTKMPolazno = NullToPrazno(GVZag.GetFocusedRowCellValue(colRMZ_TKM))
+        txtTKMPolazno = NullToPrazno(GVZag.GetFocusedRowCellValue(colRMZ_TKM2))
 
         If String.IsNullOrEmpty(txtTKMPolazno) Then
             tmpTKM = InputBox("Unesite broj TKM/TKV", "lorneTra-EDI", "") 'prvi je prompt drugi title!!!!!!

@@ -350,4 +350,49 @@ Public Class JobsDokumentiTests
         End Using
     End Sub
 
+    ' A transfer's number of its receiving side (cm_TKM, kept on that side's header and shown in RMZ_TKM2): once given
+    ' (P-2) beside the transfer's own (T-1), the prompt to change it offers P-2.
+    <Fact>
+    Public Sub PrijenosnicaOffersTheReceivingSidesNumberToChange()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim p = Otvorena(Of PrijenosniceForm)(f, f.rpVP, f.btnVPPrijenosnice)
+            Assert.True(SacekajDok(Function() p.GCZag.DataSource IsNot Nothing))
+            Klik(p.btnNovoZaglavlje)
+            p.txtBroj.Text = "1"
+            p.deDatum.EditValue = Today
+            p.cboKonto2.EditValue = 4S
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(p.btnSnimiZag)))
+            Assert.True(SacekajDok(Function() p.GVZag.RowCount = 1 AndAlso CInt(p.GVZag.GetFocusedRowCellValue(p.colRMZ_OTAC_ID)) > 0))
+            Dim meni = Function(ime As String) New Action(Sub() GetType(PrijenosniceForm).GetMethod(ime, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(p, New Object() {Nothing, EventArgs.Empty}))
+            Upit(meni("cm_TKMPolazno_Click"), "T-1")
+            Upit(meni("cm_TKM_Click"), "P-2")
+            Assert.Equal("P-2", Upit(meni("cm_TKM_Click"), Nothing))
+            ZatvoriPoruke(Sub() p.Close())
+        End Using
+    End Sub
+
+    ''' <summary>Runs the call; the InputBox it opens gets the answer typed (OK), or is closed when it is Nothing; gives
+    ''' the text the box offered.</summary>
+    Private Shared Function Upit(ByVal poziv As Action, ByVal odgovor As String) As String
+        Dim ponuda As String = Nothing
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim m = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal)
+                                   If m Is Nothing Then Exit Sub
+                                   Dim sve As Func(Of Control, IEnumerable(Of Control)) = Nothing
+                                   sve = Function(c) c.Controls.Cast(Of Control)().SelectMany(Function(d) {d}.Concat(sve(d)))
+                                   Dim tb = sve(m).OfType(Of TextBox)().FirstOrDefault()
+                                   If ponuda Is Nothing AndAlso tb IsNot Nothing Then ponuda = tb.Text
+                                   If odgovor Is Nothing OrElse tb Is Nothing Then m.Close() : Exit Sub
+                                   tb.Text = odgovor
+                                   Dugmad(m).First(Function(b) b.DialogResult = DialogResult.OK OrElse b.Text.Replace("&", "").ToUpper() = "OK").PerformClick()
+                               End Sub
+            t.Start()
+            poziv()
+            t.Stop()
+        End Using
+        Return ponuda
+    End Function
+
 End Class
