@@ -455,6 +455,8 @@ Public Class classUser
                     ValidateUser_Cloud = errOut
                     Exit Function
                 End If
+                ' Found in the local copy: the login succeeds as from the cloud.
+                errOut = 2
             ElseIf bytesKorisnik IsNot Nothing Then
                 Dim msKorisnik As New IO.MemoryStream(bytesKorisnik)
                 If msKorisnik.Length > 0 Then

@@ -117,6 +117,22 @@ Public Class StartTests
         Assert.Equal("Ana", GetUser.Ime)
     End Sub
 
+    ' Without the cloud (a port nothing listens on), the user who signed in on this machine before signs in from the
+    ' copy the login kept (tblUser_*.usr): AppLogin answers 2, as for a login on the cloud.
+    <Fact>
+    Public Sub AppLoginWithoutTheCloudSignsInFromTheLocalCopy()
+        Assert.Equal(2S, AppLogin("admin", "admin123", False, Firma, "-1"))
+        Dim kopije = Path.Combine(folder, Firma)
+        Assert.True(SacekajDok(Function() Directory.Exists(kopije) AndAlso Directory.GetFiles(kopije, "tblUser_*.usr").Length > 0))
+        Sacekaj()
+        Dim l As New TcpListener(IPAddress.Loopback, 0)
+        l.Start()
+        Dim port As Integer = CType(l.LocalEndpoint, IPEndPoint).Port
+        l.Stop()
+        PostaviAdresu(String.Format("http://127.0.0.1:{0}/", port))
+        Assert.Equal(2S, AppLogin("admin", "admin123", False, Firma, "-1"))
+    End Sub
+
     <Fact>
     Public Sub LicenceRefusalLeavesTheLicensedPagesHidden()
         Assert.Equal(2S, AppLogin("admin", "admin123", False, Firma, "-1"))
