@@ -143,7 +143,7 @@ Partial Public Class classPOSKasa
             ' The three screen flags come from the previous local copy, not from the service row.
             ' They must be read before that copy is replaced below. A copy without the column sets
             ' the flag to False.
-            If gDTPosKasa IsNot Nothing Then
+            If gDTPosKasa IsNot Nothing AndAlso gDTPosKasa.Rows.Count > 0 Then
                 If gDTPosKasa.Columns.Contains("puniekran") Then
                     POSKasaPuniEkran = CBool(gDTPosKasa.Rows(0)("puniekran"))
                 Else
@@ -166,7 +166,8 @@ Partial Public Class classPOSKasa
                 gDTPosKasa = New DataTable("POSKasa")
                 gDTPosKasa = dtKasa.Copy()
             Else
-                ' With no earlier local copy, all three screen flags default to False.
+                ' With no earlier local copy, or one without rows, all three screen flags default to
+                ' False.
                 gDTPosKasa = New DataTable("POSKasa")
                 gDTPosKasa = dtKasa.Copy()
                 POSKasaPuniEkran = False

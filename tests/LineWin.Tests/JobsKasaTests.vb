@@ -271,6 +271,18 @@ Public Class JobsKasaTests
         Assert.Equal(2D, CDec(classCjenovnik.cacheSkladCijene.Rows.Find(New Object() {2, "A1"})("SKC_CIJENASA")))
     End Sub
 
+    ' This till's settings load over a local copy that has the screen flags' column but no row (as an answer without
+    ' rows leaves it): the till is known (POSKasaOK) and the service's row becomes the local copy.
+    <Fact>
+    Public Sub TillSettingsLoadOverALocalCopyWithoutRows()
+        Dim prazna As New DataTable("POSKasa")
+        prazna.Columns.Add("puniekran", GetType(Boolean))
+        gDTPosKasa = prazna
+        Assert.Equal(0, ZatvoriPoruke(AddressOf Ucitaj))
+        Assert.True(POSKasaOK)
+        Assert.Equal(1, gDTPosKasa.Rows.Count)
+    End Sub
+
     ' A bill of 0.50 and the cash payment's button (type 0): paid is set to the bill, the change to 0.
     <Fact>
     Public Sub CashPaymentOfABillBelowOneSetsPaidToTheBill()
