@@ -387,10 +387,10 @@ Public Class classKonta
             End If
         End If
 
-        ' Offline, nothing is fetched and the flag is set, so the cache holds whatever the file
-        ' gave.
+        ' Offline, nothing is fetched and the cache holds whatever the file gave. It counts as
+        ' constructed only if the file gave a table, so that a later refresh loads it whole.
         If gOnlineOffLine = OnlineOffLine.OffLine Then 'OFF line rad, nista ne vucemo
-            cacheKonta_Constructed = True
+            cacheKonta_Constructed = cacheKonta IsNot Nothing
             Exit Sub
         End If
 
@@ -399,7 +399,7 @@ Public Class classKonta
         If cacheKonta_Tip = 4 AndAlso cacheKonta_Nacin = 2 Then
             Exit Sub
         ElseIf cacheKonta_Tip = 4 Then
-            If Not cacheKonta_Constructed Then Constructor_Konta()
+            If Not cacheKonta_Constructed AndAlso cacheKonta IsNot Nothing Then Constructor_Konta()
             cacheKonta_Tip = 1
         End If
 

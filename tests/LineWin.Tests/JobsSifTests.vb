@@ -797,4 +797,22 @@ Public Class JobsSifTests
         Assert.Null(classKonta.cacheKonta.Rows.Find("2020"))
     End Sub
 
+    ' A start without the server and without the chart's cache file (QueueKonta 3 offline), then the server back (the
+    ' online check queues QueueKonta 4): the chart is loaded from the server.
+    <Fact>
+    Public Sub KontaAStartOfflineWithoutTheCacheFileLoadsTheChartOnceOnline()
+        classKonta.QueueKonta(1)
+        Konto("2020", "Kupci u zemlji")
+        Assert.True(SacekajDok(Function() If(modZipUnzip.ReadCacheXML("tblKonta")?.Select("K_KONTO = '2020'").Length, 0) = 1))
+        IO.File.Delete(String.Format("{0}{1}\tblKonta.xml", gMyDocFolder, gFirmaGUID).Replace("\", IO.Path.DirectorySeparatorChar))
+        gOnlineOffLine = OnlineOffLine.OffLine
+        Try
+            classKonta.QueueKonta(3)
+        Finally
+            gOnlineOffLine = OnlineOffLine.OnLine
+        End Try
+        classKonta.QueueKonta(4)
+        Assert.NotNull(classKonta.cacheKonta.Rows.Find("2020"))
+    End Sub
+
 End Class
