@@ -141,9 +141,10 @@ Public Class classNapomene
                 cacheNapomene_Constructed = False
             End If
         End If
-        ' When offline, the cache stays as loaded and the service is not contacted.
+        ' When offline, the cache stays as loaded and the service is not contacted. It counts as
+        ' constructed only if there is a table, so that a later refresh with no file loads it whole.
         If gOnlineOffLine = OnlineOffLine.OffLine Then
-            cacheNapomene_Constructed = True
+            cacheNapomene_Constructed = cacheNapomene IsNot Nothing
             Exit Sub
         End If
         Dim vDatum As Date = Nothing

@@ -784,6 +784,25 @@ Public Class JobsSifTests
                                End Function))
     End Sub
 
+    ' A start without the server and without the notes' cache file (QueueNapomene 0 offline), then NapomeneForm's refresh
+    ' online (QueueNapomene 1): the notes are loaded, and a new note is saved and written to disk.
+    <Fact>
+    Public Sub NapomeneAStartOfflineWithoutTheCacheFileLoadsTheNotesOnceOnline()
+        Sacekaj()
+        IO.File.Delete(String.Format("{0}{1}\tblNapomene.xml", gMyDocFolder, gFirmaGUID).Replace("\", IO.Path.DirectorySeparatorChar))
+        gOnlineOffLine = OnlineOffLine.OffLine
+        Try
+            classNapomene.QueueNapomene(0)
+        Finally
+            gOnlineOffLine = OnlineOffLine.OnLine
+        End Try
+        classNapomene.QueueNapomene(1)
+        Dim r = classNapomene.cacheNapomene.NewRow()
+        r("NAP_ID") = -1 : r("NAP_TEXT") = "Roba se ne vraca" : r("NAP_RN") = True : r("NAP_PREDRN") = False : r("NAP_Aktivno") = True
+        Assert.True(classNapomene.Snimi(True, r))
+        Assert.True(SacekajDok(Function() If(ReadCacheXML("tblNapomene")?.Rows.Count, 0) = 1))
+    End Sub
+
     ' The chart's last account deleted (classKonta.Brisi, as KontniPlanForm deletes it): the cache file is written again
     ' without it, so a load from the file (QueueKonta 3, as a start offline reads it) does not bring it back.
     <Fact>
