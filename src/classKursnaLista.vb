@@ -283,7 +283,8 @@ Public Class classKursnaLista
             End If
         End If
         If gOnlineOffLine = OnlineOffLine.OffLine Then
-            cacheKursnaLista_Constructed = True
+            ' Only a table counts as constructed, so that a later refresh with no file loads it whole.
+            cacheKursnaLista_Constructed = cacheKursnaLista IsNot Nothing
             Exit Sub
         End If
 

@@ -803,6 +803,22 @@ Public Class JobsSifTests
         Assert.True(SacekajDok(Function() If(ReadCacheXML("tblNapomene")?.Rows.Count, 0) = 1))
     End Sub
 
+    ' A start without the server and without the rates' cache file (QueueKursnaLista 0 offline), then a refresh online
+    ' (QueueKursnaLista 1): the rate list is loaded.
+    <Fact>
+    Public Sub KursneListeAStartOfflineWithoutTheCacheFileLoadsTheRatesOnceOnline()
+        Sacekaj()
+        IO.File.Delete(String.Format("{0}{1}\tblKursnaLista.xml", gMyDocFolder, gFirmaGUID).Replace("\", IO.Path.DirectorySeparatorChar))
+        gOnlineOffLine = OnlineOffLine.OffLine
+        Try
+            classKursnaLista.QueueKursnaLista(0)
+        Finally
+            gOnlineOffLine = OnlineOffLine.OnLine
+        End Try
+        classKursnaLista.QueueKursnaLista(1)
+        Assert.True(classKursnaLista.cacheKursnaLista.Columns.Contains("KL_VALUTA"))
+    End Sub
+
     ' The chart's last account deleted (classKonta.Brisi, as KontniPlanForm deletes it): the cache file is written again
     ' without it, so a load from the file (QueueKonta 3, as a start offline reads it) does not bring it back.
     <Fact>
