@@ -13,6 +13,7 @@ Public Class classNapomene
     Public Shared cacheNapomene_ExpireInDays As Integer = 2
     Public Shared cacheNapomene_Tip As Integer = 0
     Public Shared cacheNapomene_IdleMinutes As Integer = 1
+    Private Shared ReadOnly cacheNapomene_Lock As New Object
 
     ''' <summary>
     ''' Sends the save without waiting for the server and updates the cache right away.
@@ -27,25 +28,31 @@ Public Class classNapomene
         Dim callback As System.AsyncCallback = AddressOf SnimiCallBack
         Try
             Dim dsSnimi = Drow_DS(drow, False)
-            ' A new row is in the cache before the call starts, so the callback finds it.
-            If isNew Then
-                cacheNapomene.Rows.Add(drow)
-            End If
-            ' The client travels as async state so the callback can end the call and close it.
-            cl.BeginSnimi_Napomene(gFirmaGUID, isNew, dsSnimi, callback, cl)
-            If Not isNew Then
-                drow.AcceptChanges()
-            End If
+            ' The cache is changed under the lock that the callback and the refresh take on
+            ' their pool threads.
+            SyncLock cacheNapomene_Lock
+                ' A new row is in the cache before the call starts, so the callback finds it.
+                If isNew Then
+                    cacheNapomene.Rows.Add(drow)
+                End If
+                ' The client travels as async state so the callback can end the call and close it.
+                cl.BeginSnimi_Napomene(gFirmaGUID, isNew, dsSnimi, callback, cl)
+                If Not isNew Then
+                    drow.AcceptChanges()
+                End If
+            End SyncLock
         Catch ex As Exception
             RV = False
             cl.Abort()
-            If Not isNew Then
-                ' If the save cannot be sent, an edited row goes back to its last accepted values
-                ' and a new row leaves the cache.
-                drow.RejectChanges()
-            ElseIf drow.RowState <> DataRowState.Detached Then
-                cacheNapomene.Rows.Remove(drow)
-            End If
+            SyncLock cacheNapomene_Lock
+                If Not isNew Then
+                    ' If the save cannot be sent, an edited row goes back to its last accepted values
+                    ' and a new row leaves the cache.
+                    drow.RejectChanges()
+                ElseIf drow.RowState <> DataRowState.Detached Then
+                    cacheNapomene.Rows.Remove(drow)
+                End If
+            End SyncLock
             GlobalServiceMessage("classNapomene-Snimi", ex.ToString)
         End Try
         Return RV
@@ -72,14 +79,16 @@ Public Class classNapomene
                 ' server.
                 ThreadPool.QueueUserWorkItem(AddressOf QueueNapomene, 1)
             Else
-                Try
-                    ' The row is found by the key returned in vRecnum and given the ID the server
-                    ' assigned.
-                    cacheNapomene.Rows.Find(vRecnum).Item("NAP_ID") = ID
-                    cacheNapomene.AcceptChanges()
-                Catch ex As Exception
-                End Try
-                WriteCacheXML_Async(cacheNapomene, "tblNapomene", cacheNapomene_Datum)
+                SyncLock cacheNapomene_Lock
+                    Try
+                        ' The row is found by the key returned in vRecnum and given the ID the server
+                        ' assigned.
+                        cacheNapomene.Rows.Find(vRecnum).Item("NAP_ID") = ID
+                        cacheNapomene.AcceptChanges()
+                    Catch ex As Exception
+                    End Try
+                    WriteCacheXML_Async(cacheNapomene, "tblNapomene", cacheNapomene_Datum)
+                End SyncLock
             End If
             cl.Close()
         Catch ex As Exception
@@ -107,13 +116,15 @@ Public Class classNapomene
                 End If
                 ThreadPool.QueueUserWorkItem(AddressOf QueueNapomene, 2)
             Else
-                Dim row As DataRow = cacheNapomene.Rows.Find(ID)
-                If row IsNot Nothing Then
-                    cacheNapomene.Rows.Remove(row)
-                End If
-                cacheNapomene.AcceptChanges()
-                ' The cache is written to disk even when it is now empty.
-                WriteCacheXML_Async(cacheNapomene, "tblNapomene", cacheNapomene_Datum)
+                SyncLock cacheNapomene_Lock
+                    Dim row As DataRow = cacheNapomene.Rows.Find(ID)
+                    If row IsNot Nothing Then
+                        cacheNapomene.Rows.Remove(row)
+                    End If
+                    cacheNapomene.AcceptChanges()
+                    ' The cache is written to disk even when it is now empty.
+                    WriteCacheXML_Async(cacheNapomene, "tblNapomene", cacheNapomene_Datum)
+                End SyncLock
             End If
         Catch ex As Exception
             RV = False
@@ -130,6 +141,8 @@ Public Class classNapomene
     Friend Shared Sub QueueNapomene(ByVal Tip As Integer)
         Dim i As Integer = 0
         Dim Must_Save As Boolean = False
+        ' One refresh at a time, and none while Snimi, SnimiCallBack or Brisi change the cache.
+        SyncLock cacheNapomene_Lock
         cacheNapomene_Tip = Tip
         If cacheNapomene_Tip = 0 Then
             cacheNapomene_Tip = 1
@@ -242,6 +255,7 @@ Public Class classNapomene
             End If
             TBL_DS.Dispose()
         End If
+        End SyncLock
     End Sub
 
     Private Shared Sub Constructor_Napomene()
