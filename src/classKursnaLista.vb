@@ -7,6 +7,7 @@ Public Class classKursnaLista
     Public Shared cacheKursnaLista_ExpireInDays As Integer = 2
     Public Shared cacheKursnaLista_Tip As Integer = 0
     Public Shared cacheKursnaLista_IdleMinutes As Integer = 1
+    Private Shared ReadOnly cacheKursnaLista_Lock As New Object
 
     ''' <summary>
     ''' Returns the newest rate for Valuta dated on or before NaDan, or 0 if there is none.
@@ -163,19 +164,24 @@ Public Class classKursnaLista
         Dim cbb As New AsyncCallback(AddressOf SnimiCallBack)
         Try
             ' A new row enters the cache before the call, so the reply finds it. If the call
-            ' cannot be started, it is taken out again and the edits are rolled back.
-            If isNew Then
-                cacheKursnaLista.Rows.Add(drow)
-            End If
-            ws.BeginSnimi_KursnaLista(gFirmaGUID, isNew, Drow_DS(drow, False), cbb, ws)
-            If Not isNew Then
-                drow.AcceptChanges()
-            End If
+            ' cannot be started, it is taken out again and the edits are rolled back. The cache
+            ' is changed under the lock that the reply and the refresh take on their pool threads.
+            SyncLock cacheKursnaLista_Lock
+                If isNew Then
+                    cacheKursnaLista.Rows.Add(drow)
+                End If
+                ws.BeginSnimi_KursnaLista(gFirmaGUID, isNew, Drow_DS(drow, False), cbb, ws)
+                If Not isNew Then
+                    drow.AcceptChanges()
+                End If
+            End SyncLock
         Catch ex As Exception
             bret = False
             ws.Abort()
-            If Not isNew Then drow.RejectChanges()
-            If isNew AndAlso drow.RowState <> DataRowState.Detached Then cacheKursnaLista.Rows.Remove(drow)
+            SyncLock cacheKursnaLista_Lock
+                If Not isNew Then drow.RejectChanges()
+                If isNew AndAlso drow.RowState <> DataRowState.Detached Then cacheKursnaLista.Rows.Remove(drow)
+            End SyncLock
             GlobalServiceMessage("classKursna-Snimi", ex.ToString)
         End Try
 
@@ -201,16 +207,18 @@ Public Class classKursnaLista
             Else
                 ' A new row carries a temporary KL_ID until the service assigns the real one. If
                 ' no row has OldId, ch is Nothing, and the Catch below queues a refresh.
-                If OldId <> NewId Then
-                    Dim ch As DataRow = cacheKursnaLista.Rows.Find(OldId)
-                    ch.Item("KL_ID") = NewId
-                    ch.AcceptChanges()
-                End If
-                cacheKursnaLista.AcceptChanges()
-                ' An empty cache is never written to disk.
-                If cacheKursnaLista.Rows.Count > 0 Then
-                    WriteCacheXML_Async(cacheKursnaLista, "tblKursnaLista", Now)
-                End If
+                SyncLock cacheKursnaLista_Lock
+                    If OldId <> NewId Then
+                        Dim ch As DataRow = cacheKursnaLista.Rows.Find(OldId)
+                        ch.Item("KL_ID") = NewId
+                        ch.AcceptChanges()
+                    End If
+                    cacheKursnaLista.AcceptChanges()
+                    ' An empty cache is never written to disk.
+                    If cacheKursnaLista.Rows.Count > 0 Then
+                        WriteCacheXML_Async(cacheKursnaLista, "tblKursnaLista", Now)
+                    End If
+                End SyncLock
             End If
         Catch ex As Exception
             ws.Abort()
@@ -248,11 +256,13 @@ Public Class classKursnaLista
                 End If
                 ThreadPool.QueueUserWorkItem(New WaitCallback(AddressOf QueueKursnaLista), 2)
             Else
-                Dim ch As DataRow = cacheKursnaLista.Rows.Find(ID)
-                ' A row already missing from the cache is not an error.
-                If Not ch Is Nothing Then cacheKursnaLista.Rows.Remove(ch)
-                cacheKursnaLista.AcceptChanges()
-                WriteCacheXML_Async(cacheKursnaLista, "tblKursnaLista", Now)
+                SyncLock cacheKursnaLista_Lock
+                    Dim ch As DataRow = cacheKursnaLista.Rows.Find(ID)
+                    ' A row already missing from the cache is not an error.
+                    If Not ch Is Nothing Then cacheKursnaLista.Rows.Remove(ch)
+                    cacheKursnaLista.AcceptChanges()
+                    WriteCacheXML_Async(cacheKursnaLista, "tblKursnaLista", Now)
+                End SyncLock
             End If
         Catch ex As Exception
             bret = False
@@ -271,6 +281,8 @@ Public Class classKursnaLista
         Dim i As Integer = 0
         Dim bChanged As Boolean = False
 
+        ' One refresh at a time, and none while Snimi, SnimiCallBack or Brisi change the cache.
+        SyncLock cacheKursnaLista_Lock
         cacheKursnaLista_Tip = Tip
         If cacheKursnaLista_Tip = 0 Then
             cacheKursnaLista_Tip = 1
@@ -382,6 +394,7 @@ Public Class classKursnaLista
 
             ds.Dispose()
         End If
+        End SyncLock
     End Sub
 
     ''' <summary>
