@@ -82,22 +82,7 @@ Public Class JobsAlati3Tests
                                   u.cbSviNalozi.Checked = True
                                   u.cbSveStavke.Checked = True
                                   u.GView.SetRowCellValue(u.GView.LocateByValue(0, u.colSifra, "A1"), u.colNovaNC, 9D)
-                                  Using t As New Timer With {.Interval = 100}
-                                      AddHandler t.Tick, Sub()
-                                                             Dim m = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal)
-                                                             If m Is Nothing Then Return
-                                                             Dim sve As Func(Of Control, IEnumerable(Of Control)) = Nothing
-                                                             sve = Function(c) c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(sve(x)))
-                                                             Dim tb = sve(m).OfType(Of TextBox)().FirstOrDefault()
-                                                             Dim ok = sve(m).OfType(Of Button)().FirstOrDefault(Function(x) x.DialogResult = DialogResult.OK OrElse x.Text.Replace("&", "").ToUpper() = "OK")
-                                                             If tb Is Nothing OrElse ok Is Nothing Then m.Close() : Return
-                                                             tb.Text = "0"
-                                                             ok.PerformClick()
-                                                         End Sub
-                                      t.Start()
-                                      u.cboOpcije.ItemIndex = 4
-                                      t.Stop()
-                                  End Using
+                                  JobsIzvjestajiTests.Imenovano("0", Sub() u.cboOpcije.ItemIndex = 4)
                                   u.Close()
                                   u = JobsAlatiTests.Pokreni(Of UprosjecenjeNC)(f, f.rpALATI, f.ALKontole_UprisjecenjeNC)
                                   u.cbSviNalozi.Checked = True

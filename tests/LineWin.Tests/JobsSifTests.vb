@@ -789,13 +789,7 @@ Public Class JobsSifTests
     <Fact>
     Public Sub NapomeneAStartOfflineWithoutTheCacheFileLoadsTheNotesOnceOnline()
         Sacekaj()
-        IO.File.Delete(String.Format("{0}{1}\tblNapomene.xml", gMyDocFolder, gFirmaGUID).Replace("\", IO.Path.DirectorySeparatorChar))
-        gOnlineOffLine = OnlineOffLine.OffLine
-        Try
-            classNapomene.QueueNapomene(0)
-        Finally
-            gOnlineOffLine = OnlineOffLine.OnLine
-        End Try
+        BezServeraIDatoteke("tblNapomene", Sub() classNapomene.QueueNapomene(0))
         classNapomene.QueueNapomene(1)
         Dim r = classNapomene.cacheNapomene.NewRow()
         r("NAP_ID") = -1 : r("NAP_TEXT") = "Roba se ne vraca" : r("NAP_RN") = True : r("NAP_PREDRN") = False : r("NAP_Aktivno") = True
@@ -808,13 +802,7 @@ Public Class JobsSifTests
     <Fact>
     Public Sub KursneListeAStartOfflineWithoutTheCacheFileLoadsTheRatesOnceOnline()
         Sacekaj()
-        IO.File.Delete(String.Format("{0}{1}\tblKursnaLista.xml", gMyDocFolder, gFirmaGUID).Replace("\", IO.Path.DirectorySeparatorChar))
-        gOnlineOffLine = OnlineOffLine.OffLine
-        Try
-            classKursnaLista.QueueKursnaLista(0)
-        Finally
-            gOnlineOffLine = OnlineOffLine.OnLine
-        End Try
+        BezServeraIDatoteke("tblKursnaLista", Sub() classKursnaLista.QueueKursnaLista(0))
         classKursnaLista.QueueKursnaLista(1)
         Assert.True(classKursnaLista.cacheKursnaLista.Columns.Contains("KL_VALUTA"))
     End Sub
@@ -839,15 +827,20 @@ Public Class JobsSifTests
         classKonta.QueueKonta(1)
         Konto("2020", "Kupci u zemlji")
         Assert.True(SacekajDok(Function() If(modZipUnzip.ReadCacheXML("tblKonta")?.Select("K_KONTO = '2020'").Length, 0) = 1))
-        IO.File.Delete(String.Format("{0}{1}\tblKonta.xml", gMyDocFolder, gFirmaGUID).Replace("\", IO.Path.DirectorySeparatorChar))
+        BezServeraIDatoteke("tblKonta", Sub() classKonta.QueueKonta(3))
+        classKonta.QueueKonta(4)
+        Assert.NotNull(classKonta.cacheKonta.Rows.Find("2020"))
+    End Sub
+
+    ''' <summary>A start without the server and without the table's cache file: the file deleted, then the refresh run offline.</summary>
+    Private Shared Sub BezServeraIDatoteke(ByVal tabela As String, ByVal osvjezi As Action)
+        IO.File.Delete(String.Format("{0}{1}\{2}.xml", gMyDocFolder, gFirmaGUID, tabela).Replace("\", IO.Path.DirectorySeparatorChar))
         gOnlineOffLine = OnlineOffLine.OffLine
         Try
-            classKonta.QueueKonta(3)
+            osvjezi()
         Finally
             gOnlineOffLine = OnlineOffLine.OnLine
         End Try
-        classKonta.QueueKonta(4)
-        Assert.NotNull(classKonta.cacheKonta.Rows.Find("2020"))
     End Sub
 
 End Class
