@@ -103,9 +103,8 @@ Partial Public Class classPOSKasa
             ' This is set only after Close succeeds, so a failing Close still ends in Abort.
             uspjeh = True
 
-            ' With zero rows, the properties keep their previous values. An empty copy still
-            ' replaces gDTPosKasa and POSKasaOK still becomes True, so a later offline fallback
-            ' finds no row.
+            ' With zero rows, the properties and gDTPosKasa keep their previous values and
+            ' POSKasaOK ends False, so a later offline fallback still finds the last row.
             If dtKasa.Rows.Count > 0 Then
                 With dtKasa
                     ' Columns read with CShort, CByte or CBool must not be DBNull. A null there
@@ -138,6 +137,9 @@ Partial Public Class classPOSKasa
                     _RestoranskaKasaTip = NullToInt16(.Rows(0)("SPOS_VRSTAPRINTERA"))
                     _BrojKopijaNaUdaljene = NullToInt16(.Rows(0)("SPOS_BROJKOPIJA"))
                 End With
+            Else
+                POSKasaOK = False
+                Exit Try
             End If
 
             ' The three screen flags come from the previous local copy, not from the service row.

@@ -271,8 +271,8 @@ Public Class JobsKasaTests
         Assert.Equal(2D, CDec(classCjenovnik.cacheSkladCijene.Rows.Find(New Object() {2, "A1"})("SKC_CIJENASA")))
     End Sub
 
-    ' This till's settings load over a local copy that has the screen flags' column but no row (as an answer without
-    ' rows leaves it): the till is known (POSKasaOK) and the service's row becomes the local copy.
+    ' This till's settings load over a local copy that has the screen flags' column but no row: the till is known
+    ' (POSKasaOK) and the service's row becomes the local copy.
     <Fact>
     Public Sub TillSettingsLoadOverALocalCopyWithoutRows()
         Dim prazna As New DataTable("POSKasa")
@@ -280,6 +280,23 @@ Public Class JobsKasaTests
         gDTPosKasa = prazna
         Assert.Equal(0, ZatvoriPoruke(AddressOf Ucitaj))
         Assert.True(POSKasaOK)
+        Assert.Equal(1, gDTPosKasa.Rows.Count)
+    End Sub
+
+    ' The service's answer for this till has no row (a server that keeps no till): the till is not known (POSKasaOK False)
+    ' and the local copy keeps the last answer's row for a later start without the service.
+    <Fact>
+    Public Sub TillSettingsAnswerWithoutRowsKeepsTheLocalCopy()
+        Assert.Equal(0, ZatvoriPoruke(AddressOf Ucitaj))
+        server.Stop()
+        Dim prazan As New CloudServer.Server(New Uri(modPomocneFunkcije.CloudBaseAddress()).Port, Nothing, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "users.xml"))
+        prazan.Start()
+        Try
+            InicijalizacijaPosKase()
+        Finally
+            prazan.Stop()
+        End Try
+        Assert.False(POSKasaOK)
         Assert.Equal(1, gDTPosKasa.Rows.Count)
     End Sub
 
