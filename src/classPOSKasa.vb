@@ -206,7 +206,7 @@ Partial Public Class classPOSKasa
                 With gDTPosKasa
                     _Kasa = NullToInt16(.Rows(0)("SPOS_KASA"))
                     _Skladiste = CShort(.Rows(0)("SPOS_SKLADISTE"))
-                    _LicencaKase_VrstaKase = CShort(.Rows(0)("SPOS_VRSTAKASE"))
+                    _LicencaKase_VrstaKase = NullToInt16(.Rows(0)("SPOS_VRSTAKASE"))
                     _UnosPartnera = CShort(.Rows(0)("SPOS_UNOSPARTNERA"))
                     _KoristeSeKartice = CBool(.Rows(0)("SPOS_KORISTESEKARTICE"))
                     _PortZaKartice = NullToPrazno(.Rows(0)("SPOS_PORTZAKARTICE"))

@@ -300,6 +300,18 @@ Public Class JobsKasaTests
         Assert.Equal(1, gDTPosKasa.Rows.Count)
     End Sub
 
+    ' The till's kind is empty in the service's row, which the local copy keeps; then the service cannot be reached: the
+    ' till starts from the local copy (POSKasaOK) with the kind 0, as the online start reads an empty kind.
+    <Fact>
+    Public Sub TillSettingsWithAnEmptyKindStartFromTheLocalCopyOffline()
+        Assert.Equal(0, ZatvoriPoruke(AddressOf Ucitaj))
+        gDTPosKasa.Rows(0)("SPOS_VRSTAKASE") = DBNull.Value
+        server.Stop()
+        InicijalizacijaPosKase()
+        Assert.True(POSKasaOK)
+        Assert.Equal(0S, GetKasa.LicencaKase_VrstaKase)
+    End Sub
+
     ' A bill of 0.50 and the cash payment's button (type 0): paid is set to the bill, the change to 0.
     <Fact>
     Public Sub CashPaymentOfABillBelowOneSetsPaidToTheBill()
