@@ -444,7 +444,7 @@ Public Class classPumpePOS
                 fn = System.IO.Path.GetFileNameWithoutExtension(fn)
                 'Format imena fajla "point_xx_y.txt
                 'izbaci sve prije "_"
-                fn = fn.Substring(fn.LastIndexOf("_") + 1)
+                fn = fn.Substring(fn.IndexOf("_") + 1)
                 Dim Pumpa As Short
                 Dim Pistolj As Short
                 'uzmi brojeve pumpe i pistolja

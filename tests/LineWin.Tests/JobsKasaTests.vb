@@ -312,6 +312,31 @@ Public Class JobsKasaTests
         Assert.Equal(0S, GetKasa.LicencaKase_VrstaKase)
     End Sub
 
+    ' The pumps' program writes a dispense file point_<pump>_<nozzle> into the till's input folder, here of pump 01 and
+    ' nozzle 2: the till gets pump 1, nozzle 2, the fuel and the litres.
+    <Fact>
+    Public Sub PumpsDispenseFileGivesItsPumpAndNozzle()
+        File.WriteAllText(Path.Combine(Path.GetTempPath(), "point_01_2.TXT"), "95;10.00;2.50;25.00")
+        Dim e As New FileSystemEventArgs(WatcherChangeTypes.Created, Path.GetTempPath(), "point_01_2.TXT")
+        Assert.Equal("1/2/95/10/WORKP" & e.FullPath, PorukaPumpi("fswIn_Created", e))
+    End Sub
+
+    ' Runs the pumps' watcher event (classPumpePOS) for a till's form that takes the pumps' input: gives what the form
+    ' was sent, pump/nozzle/fuel/litres/message.
+    Private Shared Function PorukaPumpi(ByVal dogadjaj As String, ByVal e As EventArgs) As String
+        Dim poruka As String = Nothing
+        Using f As New Form, p As New classPumpePOS(Nothing, "")
+            Dim rucka = f.Handle
+            Dim t = GetType(classPumpePOS)
+            t.GetField("_ClientForm", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(p, f)
+            Dim ulaz = t.GetField("_clientInput", BindingFlags.NonPublic Or BindingFlags.Instance)
+            Dim primi As Action(Of Short, Short, String, Decimal, Decimal, Decimal, String) = Sub(pumpa, pistolj, gorivo, litara, cijena, iznos, msg) poruka = String.Join("/", pumpa, pistolj, gorivo, litara, msg)
+            ulaz.SetValue(p, [Delegate].CreateDelegate(ulaz.FieldType, primi.Target, primi.Method))
+            t.GetMethod(dogadjaj, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(p, New Object() {Nothing, e})
+        End Using
+        Return poruka
+    End Function
+
     ' A bill of 0.50 and the cash payment's button (type 0): paid is set to the bill, the change to 0.
     <Fact>
     Public Sub CashPaymentOfABillBelowOneSetsPaidToTheBill()
