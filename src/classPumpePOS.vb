@@ -471,7 +471,7 @@ Public Class classPumpePOS
         fileName = System.IO.Path.GetFileNameWithoutExtension(e.Name)
         'Format imena fajla "point_xx_y.dat
         'izbaci sve prije "_"
-        fileName = fileName.Substring(fileName.LastIndexOf("_") + 1)
+        fileName = fileName.Substring(fileName.IndexOf("_") + 1)
         'ostaje xx_y (xx je broj pumpe, y je broj pistolja
         Dim Pumpa As Short
         Dim Pistolj As Short

@@ -321,6 +321,13 @@ Public Class JobsKasaTests
         Assert.Equal("1/2/95/10/WORKP" & e.FullPath, PorukaPumpi("fswIn_Created", e))
     End Sub
 
+    ' The dispense file of pump 01 and nozzle 2 renamed in the till's input folder: the till hears that nozzle is free.
+    <Fact>
+    Public Sub PumpsRenamedDispenseFileFreesItsPumpAndNozzle()
+        Dim e As New RenamedEventArgs(WatcherChangeTypes.Renamed, Path.GetTempPath(), "point_01_2.TXT", "point_01_2.tmp")
+        Assert.Equal("1/2//0/FREEP", PorukaPumpi("fswIn_Renamed", e))
+    End Sub
+
     ' Runs the pumps' watcher event (classPumpePOS) for a till's form that takes the pumps' input: gives what the form
     ' was sent, pump/nozzle/fuel/litres/message.
     Private Shared Function PorukaPumpi(ByVal dogadjaj As String, ByVal e As EventArgs) As String
