@@ -509,18 +509,21 @@ Partial Public Class POSForm
                 End Try
             ElseIf bMozeVagaBarkodRad = 2 AndAlso myArtikalStruktura.Masa = -42 Then
                 Dim POSVagaOPOSPesho As Decimal = 0.0
+                Dim vagaPreuzeta As Boolean = False
                 Try
                     ' Claim waits up to 3000 ms and ReadWeight up to 1000 ms. Any failure is
                     ' swallowed, so the quantity becomes 0.
                     tagPOSVaga.posCommon.Claim(3000)
+                    vagaPreuzeta = True
                     tagPOSVaga.posCommon.DeviceEnabled = True
                     '-----------------------------------------------
                     POSVagaOPOSPesho = vagaOPOS.ReadWeight(1000)
                     '-----------------------------------------------
                 Catch ex As Exception
                 End Try
-                ' Release is outside the Try, so it runs after a failed read as well.
-                tagPOSVaga.posCommon.Release()
+                ' Release is outside the Try, so it runs after a failed read as well; a scale that
+                ' was not claimed is not released.
+                If vagaPreuzeta Then tagPOSVaga.posCommon.Release()
                 ceKolicina.EditValue = FMDec(POSVagaOPOSPesho, 3)
                 ' When the code field was the last control, the line is added straight away.
                 ' Otherwise focus moves on with Tab.
