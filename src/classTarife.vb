@@ -25,6 +25,7 @@ Public Class classTarife
     ''' </summary>
     Public Shared cacheTarife_Tip As Integer = 0
     Public Shared cacheTarife_IdleMinutes As Integer = 1
+    Private Shared ReadOnly cacheTarife_Lock As New Object
 
     ''' <summary>
     ''' Returns True only when the service answers with an empty string. Any other answer means the
@@ -65,16 +66,18 @@ Public Class classTarife
                 ' local rows match the server after the refusal.
                 ThreadPool.QueueUserWorkItem(AddressOf QueueTarife, 2)
             Else
-                Dim drow As DataRow
-                ' Find relies on the TAR_BROJ primary key set in Constructor_Tarife.
-                drow = cacheTarife.Rows.Find(ID)
-                If drow IsNot Nothing Then
-                    cacheTarife.Rows.Remove(drow)
-                End If
-                cacheTarife.AcceptChanges()
-                ' The file is rewritten even when the last row is removed, stamped with the last
-                ' sync's server time.
-                WriteCacheXML_Async(cacheTarife, "tblTarife", cacheTarife_Datum)
+                SyncLock cacheTarife_Lock
+                    Dim drow As DataRow
+                    ' Find relies on the TAR_BROJ primary key set in Constructor_Tarife.
+                    drow = cacheTarife.Rows.Find(ID)
+                    If drow IsNot Nothing Then
+                        cacheTarife.Rows.Remove(drow)
+                    End If
+                    cacheTarife.AcceptChanges()
+                    ' The file is rewritten even when the last row is removed, stamped with the last
+                    ' sync's server time.
+                    WriteCacheXML_Async(cacheTarife, "tblTarife", cacheTarife_Datum)
+                End SyncLock
             End If
 
             Return nRet
@@ -103,22 +106,27 @@ Public Class classTarife
         result = String.Empty
         Try
             ' The client is passed as the async state so the callback can end the call and close
-            ' it.
-            ws.BeginSnimi_Tarife(gFirmaGUID, isNew, Drow_DS(drow), result, ac, ws)
+            ' it. The cache is changed under the lock that the reply and the refresh take on their
+            ' pool threads.
+            SyncLock cacheTarife_Lock
+                ws.BeginSnimi_Tarife(gFirmaGUID, isNew, Drow_DS(drow), result, ac, ws)
 
-            If isNew Then
-                ' drow must be a detached row shaped like cacheTarife, because Rows.Add throws for
-                ' a row that already belongs to a table.
-                cacheTarife.Rows.Add(drow)
-            Else
-                drow.AcceptChanges()
-            End If
+                If isNew Then
+                    ' drow must be a detached row shaped like cacheTarife, because Rows.Add throws for
+                    ' a row that already belongs to a table.
+                    cacheTarife.Rows.Add(drow)
+                Else
+                    drow.AcceptChanges()
+                End If
+            End SyncLock
             Return True
 
         Catch ex As Exception
             ' The call never started, so pending edits to an existing row are undone. A new row
             ' was not added yet.
-            If Not isNew Then drow.RejectChanges()
+            SyncLock cacheTarife_Lock
+                If Not isNew Then drow.RejectChanges()
+            End SyncLock
             ws.Abort()
             GlobalServiceMessage("classTarife-Snimi", ex.ToString)
             Return False
@@ -146,7 +154,9 @@ Public Class classTarife
                 ' A full refresh (mode 1) brings a refused edit back to the server's values.
                 ThreadPool.QueueUserWorkItem(AddressOf QueueTarife, 1)
             Else
-                WriteCacheXML_Async(cacheTarife, "tblTarife", cacheTarife_Datum)
+                SyncLock cacheTarife_Lock
+                    WriteCacheXML_Async(cacheTarife, "tblTarife", cacheTarife_Datum)
+                End SyncLock
             End If
 
         Catch ex As Exception
@@ -211,6 +221,8 @@ Public Class classTarife
         Dim tLastDate As Date
         Dim needToWriteCacheXML As Boolean = False
         Dim syncSkipped As Boolean = False
+        ' One refresh at a time, and none while Snimi, SnimiCallBack or Brisi change the cache.
+        SyncLock cacheTarife_Lock
         cacheTarife_Tip = Tip
 
         If cacheTarife_Tip = 0 Then
@@ -329,6 +341,7 @@ Public Class classTarife
 
             dsRead.Dispose()
         End If
+        End SyncLock
     End Sub
 
     ''' <summary>
