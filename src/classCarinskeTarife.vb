@@ -108,14 +108,16 @@ Public Class classCarinskeTarife
                 End If
                 System.Threading.ThreadPool.QueueUserWorkItem(AddressOf QueueCarinskeTarife, 2)
             Else
-                ' Find relies on the primary key set in Constructor_CarinskeTarife.
-                Dim objToRemove As DataRow = cacheCarinskeTarife.Rows.Find(ID)
-                If objToRemove IsNot Nothing Then
-                    cacheCarinskeTarife.Rows.Remove(objToRemove)
-                    cacheCarinskeTarife.AcceptChanges()
-                    ' The file is rewritten even when the last row is removed.
-                    WriteCacheXML_Async(cacheCarinskeTarife, "tblTarifeCarina", Now())
-                End If
+                SyncLock cacheCarinskeTarife_Lock
+                    ' Find relies on the primary key set in Constructor_CarinskeTarife.
+                    Dim objToRemove As DataRow = cacheCarinskeTarife.Rows.Find(ID)
+                    If objToRemove IsNot Nothing Then
+                        cacheCarinskeTarife.Rows.Remove(objToRemove)
+                        cacheCarinskeTarife.AcceptChanges()
+                        ' The file is rewritten even when the last row is removed.
+                        WriteCacheXML_Async(cacheCarinskeTarife, "tblTarifeCarina", Now())
+                    End If
+                End SyncLock
             End If
         Catch ex As Exception
             ret = False
@@ -272,6 +274,8 @@ Public Class classCarinskeTarife
         Dim ULCONVERSIONDATE As Date = DateTime.MinValue
         Dim IsNadodani As Boolean = False
 
+        ' One refresh at a time, and none while Snimi, SnimiCallBack or Brisi change the cache.
+        SyncLock cacheCarinskeTarife_Lock
         cacheCarinskeTarife_Tip = Tip
 
         Select Case cacheCarinskeTarife_Tip
@@ -462,12 +466,15 @@ Public Class classCarinskeTarife
 
             Podaci.Dispose()
 
-            If Not fmain Is Nothing Then fmain.PrikazProgresaOsvjezavanja("Carinske tarife")
+            ' Shown from another pool thread: its Invoke waits for the UI thread, which may itself
+            ' be waiting for the lock held here.
+            If Not fmain Is Nothing Then System.Threading.ThreadPool.QueueUserWorkItem(Sub(o) fmain.PrikazProgresaOsvjezavanja("Carinske tarife"))
 
         Else
             cacheCarinskeTarife_Nacin = prevNacin
             GlobalServiceMessage("classCarinskeTarife-Queue", result)
         End If
+        End SyncLock
     End Sub
 
     ''' <summary>
