@@ -1010,23 +1010,20 @@ Public Class SQLForm
     End Sub
 
     Private Sub btnExportCSV_Click(sender As Object, e As EventArgs) Handles btnExportCSV.Click
+        If cboProcedura.Text = "" Then Exit Sub
+        If GControl.DataSource Is Nothing Then Exit Sub
 
-        Dim proxy As LineWin.CloudAlati.CloudAlatiClient
-        proxy = New LineWin.CloudAlati.CloudAlatiClient
-        proxy.ClientCredentials.UserName.UserName = gAutoLoginKorisnik
-        proxy.ClientCredentials.UserName.Password = gAutoLoginPassword
-        proxy.Endpoint.Address = New EndpointAddress(Get_BL_Service_URI("CloudAlati"))
+        Dim FName As String = ""
 
-        Dim jsonText As String = String.Empty
-        Try
-            jsonText = proxy.GetJSONText(gFirmaGUID, "us_JSON1")
-            proxy.Close()
-            GControl.DataSource = Nothing
-            GControl.DataSource = jsonText.ToArray()
-        Catch ex As Exception
-            MsgBox(ex.Message)
-        End Try
+        FName = cboProcedura.Text.Replace(" ", "_").Trim
+        If txt1.Visible Then FName = FName + "_" + txt1.Text.Replace(" ", "_").Trim
+        If txt2.Visible Then FName = FName + "_" + txt2.Text.Replace(" ", "_").Trim
+        If txt3.Visible Then FName = FName + "_" + txt3.Text.Replace(" ", "_").Trim
+        If txt4.Visible Then FName = FName + "_" + txt4.Text.Replace(" ", "_").Trim
+        If txt5.Visible Then FName = FName + "_" + txt5.Text.Replace(" ", "_").Trim
+        If txt6.Visible Then FName = FName + "_" + txt6.Text.Replace(" ", "_").Trim
 
+        Export_GV_CSV(GView, FName)
     End Sub
 
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click

@@ -1,5 +1,6 @@
 Imports System.IO
 Imports LineWin
+Imports System.Windows.Forms
 
 ' The screens of part D (document manager, travel orders, vehicle service, CRM, tools, reports), each
 ' through its own code against the stand-in cloud server (stubs/CloudServer) on the address of app.config
@@ -224,6 +225,34 @@ Public Class ScreensDTests
             Assert.Equal("Kupci", dt.Rows(1)("Naziv"))
             Assert.Equal(2, f.TLV.AllNodesCount)
         End Using
+    End Sub
+
+    ' SQLForm's Export CSV button writes the grid's rows to the file named in its save dialog, as the Excel button exports
+    ' them; any other window it opens (a message) is closed.
+    <Fact>
+    Public Sub SQLFormExportCSVWritesTheGridsRows()
+        Dim csv = Path.Combine(Path.GetTempPath(), "sqlcsv_" & Guid.NewGuid.ToString("N") & ".csv")
+        Dim sve As Func(Of Control, IEnumerable(Of Control)) = Function(c) c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(sve(x)))
+        Using f As New SQLForm, t As New Timer With {.Interval = 100}
+            f.cboProcedura.Properties.DataSource = ScreensDServer.T("Procedure", {"NAME", "FNAME"}, {"us_Prodaja", "Prodaja"})
+            f.cboProcedura.Properties.ValueMember = "NAME" : f.cboProcedura.Properties.DisplayMember = "FNAME"
+            f.cboProcedura.EditValue = "us_Prodaja"
+            f.GControl.DataSource = ScreensDServer.T("Rezultat", {"Grupa", "Iznos"}, {"Voce", 120D}, {"Povrce", 80D})
+            AddHandler t.Tick, Sub()
+                                   Dim m = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal)
+                                   If m Is Nothing Then Exit Sub
+                                   Dim ime = sve(m).OfType(Of ComboBox)().FirstOrDefault(Function(x) x.DropDownStyle = ComboBoxStyle.DropDown)
+                                   If ime Is Nothing Then m.Close() : Exit Sub
+                                   ime.Text = csv
+                                   sve(m).OfType(Of Button)().First(Function(x) x.Text.Replace("&", "") = "Save").PerformClick()
+                               End Sub
+            t.Start()
+            Klik(f.btnExportCSV)
+            t.Stop()
+        End Using
+        Assert.True(File.Exists(csv))
+        Assert.Equal({"Grupa;Iznos", "Voce;120", "Povrce;80"}, File.ReadAllLines(csv))
+        File.Delete(csv)
     End Sub
 
     <Fact>
