@@ -192,11 +192,11 @@ Partial Public Class RMFakturaJUR
 
                 If RMIzvDS.Tables("Faktura").Rows(I).Item("POREZ") <> 0D Then
                     ' The base is the gross amount minus the per unit tax times quantity. For
-                    ' example, 117 - 5.6666666667 * 3 is about 100. A zero POREZ sets the base to
-                    ' 0 rather than to the gross amount.
+                    ' example, 117 - 5.6666666667 * 3 is about 100. A zero POREZ leaves no tax to
+                    ' take off, so the base is the gross amount.
                     RMIzvDS.Tables("Faktura").Rows(I).Item("OSNOVICA") = RMIzvDS.Tables("Faktura").Rows(I).Item("IZNOSSA") - (RMIzvDS.Tables("Faktura").Rows(I).Item("POREZ") * RMIzvDS.Tables("Faktura").Rows(I).Item("KOL"))
                 Else
-                    RMIzvDS.Tables("Faktura").Rows(I).Item("OSNOVICA") = 0D
+                    RMIzvDS.Tables("Faktura").Rows(I).Item("OSNOVICA") = RMIzvDS.Tables("Faktura").Rows(I).Item("IZNOSSA")
                 End If
 
             End If

@@ -254,4 +254,35 @@ Public Class JobsNarudzbe2Tests
         End Try
     End Sub
 
+    ' The compact invoice's net print (ParNeto "2") of that invoice with its line A2 at a zero tax rate (gross price = net
+    ' price 1.00): the line's tax base is its gross amount 10 x 1.00, not 0.
+    <Fact>
+    Public Sub CompactInvoiceNetPrintGivesAZeroRateLineItsGrossAmountAsBase()
+        Dim staro = Tuple.Create(GL_ROBNO, GL_PRO)
+        GL_ROBNO = 1 : GL_PRO = 1
+        Try
+            JobsUpitiTests.Ucitaj()
+            JobsUpitiTests.Dokumenti()
+            Dim id As Integer
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim fak = Otvori(Of FaktureForm)(f, f.rpVP, f.btnVPFakture)
+                h = fak.Handle
+                JobsNarudzbeTests.Ucitana(fak)
+                Assert.True(SacekajDok(Function() fak.GVZag.RowCount = 1))
+                id = CInt(fak.GVZag.GetFocusedRowCellValue(fak.colRMZ_ID))
+                ZatvoriPoruke(Sub() fak.Close())
+            End Using
+            Dim ds As New DataSet
+            ds.Tables.Add(CType(New RMFakturaJUR(Nothing, False, "", "", id).DataSource, DataSet).Tables("Faktura").Copy())
+            ds.Tables.Add("NP")
+            Dim a2 = ds.Tables("Faktura").Select("ARTIKAL_SIFRA = 'A2'")(0)
+            a2("POREZPOS") = 0D : a2("CIJENASA") = a2("CIJENABEZ")
+            Dim t = CType(New RMFakturaJUR(ds, False, "", "", id, ParNeto:="2").DataSource, DataSet).Tables("Faktura")
+            Assert.Equal(10D, CDec(t.Select("ARTIKAL_SIFRA = 'A2'")(0)("OSNOVICA")))
+        Finally
+            GL_ROBNO = staro.Item1 : GL_PRO = staro.Item2
+        End Try
+    End Sub
+
 End Class
