@@ -179,11 +179,11 @@ Partial Public Class RMFaktura
                     DS.Tables("Faktura").Rows(index).Item("POREZ") = 0
                 End If
                 DS.Tables("Faktura").Rows(index).Item("POREZ_PRECIZNI") = Pdv
-                ' Rows with no unit tax get a base of 0, not their amount.
+                ' Rows with no unit tax have none to take off: their base is their amount.
                 If DS.Tables("Faktura").Rows(index).Item("POREZ") <> 0 Then
                     DS.Tables("Faktura").Rows(index).Item("OSNOVICA") = DS.Tables("Faktura").Rows(index).Item("IZNOSSA") - (DS.Tables("Faktura").Rows(index).Item("POREZ") * DS.Tables("Faktura").Rows(index).Item("KOL"))
                 Else
-                    DS.Tables("Faktura").Rows(index).Item("OSNOVICA") = 0
+                    DS.Tables("Faktura").Rows(index).Item("OSNOVICA") = DS.Tables("Faktura").Rows(index).Item("IZNOSSA")
                 End If
             End If
 

@@ -254,7 +254,7 @@ Public Class JobsNarudzbe2Tests
         End Try
     End Sub
 
-    ' The compact invoice's net print (ParNeto "2") of that invoice with its line A2 at a zero tax rate (gross price = net
+    ' The compact and the full invoice's net print (ParNeto "2") of that invoice with its line A2 at a zero tax rate (gross price = net
     ' price 1.00): the line's tax base is its gross amount 10 x 1.00, not 0.
     <Fact>
     Public Sub CompactInvoiceNetPrintGivesAZeroRateLineItsGrossAmountAsBase()
@@ -279,6 +279,8 @@ Public Class JobsNarudzbe2Tests
             Dim a2 = ds.Tables("Faktura").Select("ARTIKAL_SIFRA = 'A2'")(0)
             a2("POREZPOS") = 0D : a2("CIJENASA") = a2("CIJENABEZ")
             Dim t = CType(New RMFakturaJUR(ds, False, "", "", id, ParNeto:="2").DataSource, DataSet).Tables("Faktura")
+            Assert.Equal(10D, CDec(t.Select("ARTIKAL_SIFRA = 'A2'")(0)("OSNOVICA")))
+            t = CType(New RMFaktura(ds, False, "", "", id, ParNeto:="2").DataSource, DataSet).Tables("Faktura")
             Assert.Equal(10D, CDec(t.Select("ARTIKAL_SIFRA = 'A2'")(0)("OSNOVICA")))
         Finally
             GL_ROBNO = staro.Item1 : GL_PRO = staro.Item2
