@@ -523,8 +523,8 @@ Partial Public Class ReversiForm
 
                 Dim selectedRowsGV_A As Integer()
                 selectedRowsGV_A = GVSta.GetSelectedRows()
-                For Each i In selectedRowsGV_A
-                    dtSta.Rows.Remove(GVSta.GetDataRow(i))
+                For Each drSta As DataRow In Array.ConvertAll(selectedRowsGV_A, Function(h As Integer) GVSta.GetDataRow(h))
+                    dtSta.Rows.Remove(drSta)
 
                 Next
 

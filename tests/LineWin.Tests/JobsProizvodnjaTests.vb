@@ -300,6 +300,41 @@ Public Class JobsProizvodnjaTests
         End Using
     End Sub
 
+    ' Two lines of a reversal deleted together: A1 and A2 saved, the journal chosen again in the year box (the list deletes
+    ' only there), both lines selected (with the grid's multiple selection) and the Delete key's question answered yes;
+    ' the only message is that question, and the lines show neither.
+    <Fact>
+    Public Sub TwoSelectedReversalLinesAreDeletedTogether()
+        Using f As New MainForm
+            Dim h = f.Handle
+            Dim r = Otvori(Of ReversiForm)(f, f.rpPRO, f.btnPROReversi)
+            Ucitana(r)
+            Assert.True(Ucitan(r))
+            ZatvoriPoruke(Sub() Klik(r.btnNovoZaglavlje))
+            Assert.True(Ucitan(r))
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(r.btnSnimiZag)))
+            Assert.True(SacekajDok(Function() r.GVZag.RowCount = 1 AndAlso CInt(r.GVZag.GetFocusedRowCellValue(r.colREZ_ID)) > 0))
+            Assert.Equal(0, ZatvoriPoruke(Sub() Klik(r.btnNovaStavka)))
+            For Each s In {({"A1", 4D}), ({"A2", 1D})}
+                Assert.Equal(0, Unesi(r.txtSifra, s(0)))
+                If r.txtSifraOpis.Text = "" Then r.txtSifraOpis.Text = s(0)
+                r.ceIzlaz.EditValue = s(1)
+                Assert.Equal(0, ZatvoriPoruke(Sub() Klik(r.btnSnimiSta)))
+            Next
+            Assert.True(SacekajDok(Function() r.GVSta.RowCount = 2 AndAlso Enumerable.Range(0, 2).All(Function(i) CInt(r.GVSta.GetRowCellValue(i, r.colRES_ID)) > 0)))
+            ZatvoriPoruke(Sub() Klik(r.btnOtkaziSta))
+            r.cboGodina.EditValue = CStr(gUserGodina)
+            r.cboGodina.EditValue = "Dnevnik"
+            Assert.True(SacekajDok(Function() r.GVSta.RowCount = 2))
+            r.GVSta.OptionsSelection.MultiSelect = True
+            r.GVSta.SelectRow(0)
+            r.GVSta.SelectRow(1)
+            Assert.Equal(1, JobsAlatiTests.Odgovori(Sub() JobsDokumenti2Tests.Tipka(r.GVSta, Keys.Delete)).Count)
+            Assert.Equal(0, r.GVSta.RowCount)
+            ZatvoriPoruke(Sub() r.Close())
+        End Using
+    End Sub
+
     ' The auxiliary documents and the reversals of the VP and PRO pages are one screen each: each item opens it for
     ' its page's kind of warehouse, and the reversals on that page's warehouse (VP 1, PRO 3).
     <Fact>
