@@ -519,7 +519,9 @@ Partial Public Class ReversiForm
                 staId = CInt(GVSta.GetFocusedRowCellValue(colRES_ID))
                 myFasRowIndex = GVSta.FocusedRowHandle
 
-                classRMRevSta.Delete(ids)
+                For Each id As String In ids.Split(","c)
+                    classRMRevSta.Delete(id)
+                Next
 
                 Dim selectedRowsGV_A As Integer()
                 selectedRowsGV_A = GVSta.GetSelectedRows()

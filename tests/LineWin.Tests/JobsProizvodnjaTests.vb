@@ -302,7 +302,7 @@ Public Class JobsProizvodnjaTests
 
     ' Two lines of a reversal deleted together: A1 and A2 saved, the journal chosen again in the year box (the list deletes
     ' only there), both lines selected (with the grid's multiple selection) and the Delete key's question answered yes;
-    ' the only message is that question, and the lines show neither.
+    ' the only message is that question, the server is asked to delete each line, and the lines show neither.
     <Fact>
     Public Sub TwoSelectedReversalLinesAreDeletedTogether()
         Using f As New MainForm
@@ -329,7 +329,15 @@ Public Class JobsProizvodnjaTests
             r.GVSta.OptionsSelection.MultiSelect = True
             r.GVSta.SelectRow(0)
             r.GVSta.SelectRow(1)
-            Assert.Equal(1, JobsAlatiTests.Odgovori(Sub() JobsDokumenti2Tests.Tipka(r.GVSta, Keys.Delete)).Count)
+            ' (the stand-in, in this process, writes each operation it answers to the console)
+            Dim konzola = Console.Out, zapis As New IO.StringWriter
+            Console.SetOut(zapis)
+            Try
+                Assert.Equal(1, JobsAlatiTests.Odgovori(Sub() JobsDokumenti2Tests.Tipka(r.GVSta, Keys.Delete)).Count)
+            Finally
+                Console.SetOut(konzola)
+            End Try
+            Assert.Equal(2, Split(zapis.ToString(), "ICloudRMServisi7.DeleteSta").Length - 1)
             Assert.Equal(0, r.GVSta.RowCount)
             ZatvoriPoruke(Sub() r.Close())
         End Using
