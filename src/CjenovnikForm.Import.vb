@@ -317,6 +317,8 @@ Partial Public Class CjenovnikForm
 
         myDT.Dispose()
     End Sub
+    ''' <summary>The colour markers of the two colouring actions, 250 or 251, per grid data row; GView_RowStyle paints by them.</summary>
+    Private bojeRedova As New Dictionary(Of DataRow, Int16)
     Private Sub Oboji_BezPrometa()
 
 
@@ -350,14 +352,14 @@ Partial Public Class CjenovnikForm
             ' Items listed by the service keep 0. Items missing from the list are marked 250 and
             ' drawn LightSalmon.
             If DT.Rows.Find(GView.GetRowCellValue(i, colSKC_SIFRA)) Is Nothing Then
-                ' The colour markers are written into the SKC_HAPPYHOUR cell itself, so each row's
-                ' happy-hour value in the grid data becomes 0, 250 or 251. Only 250 and 251 have a
-                ' colour in GView_RowStyle; every other value paints white.
-                GView.SetRowCellValue(i, colSKC_HAPPYHOUR, 250)
+                ' The colour markers are kept in bojeRedova, so the rows' happy-hour values stay as
+                ' they are. Only 250 and 251 have a colour in GView_RowStyle; 0 paints white.
+                bojeRedova(GView.GetDataRow(i)) = 250
             Else
-                GView.SetRowCellValue(i, colSKC_HAPPYHOUR, 0)
+                bojeRedova(GView.GetDataRow(i)) = 0
             End If
         Next
+        GView.RefreshData()
         DT.Dispose()
     End Sub
     Private Sub Oboji_Sumljive()
@@ -369,11 +371,12 @@ Partial Public Class CjenovnikForm
             ' A row is flagged 251 (Gold) when the purchase price is 0, the price without tax is
             ' 0, or that price is below cost. For example, NC 10 and CIJENABEZ 8 gives 251.
             If GView.GetRowCellValue(i, colSKC_NC) = 0D Or GView.GetRowCellValue(i, colSKC_CIJENABEZ) = 0D Or GView.GetRowCellValue(i, colSKC_CIJENABEZ) < GView.GetRowCellValue(i, colSKC_NC) Then
-                GView.SetRowCellValue(i, colSKC_HAPPYHOUR, 251)
+                bojeRedova(GView.GetDataRow(i)) = 251
             Else
-                GView.SetRowCellValue(i, colSKC_HAPPYHOUR, 0)
+                bojeRedova(GView.GetDataRow(i)) = 0
             End If
         Next
+        GView.RefreshData()
     End Sub
     Private Sub GView_RowStyle(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowStyleEventArgs) Handles GView.RowStyle
         ' While isLoadingBoje is set, rows keep their default appearance.
@@ -382,7 +385,7 @@ Partial Public Class CjenovnikForm
 
             ' Negative handles are group and special rows, and these are never coloured.
             If e.RowHandle >= 0 Then
-                myHour = GView.GetRowCellValue(e.RowHandle, colSKC_HAPPYHOUR)
+                bojeRedova.TryGetValue(GView.GetDataRow(e.RowHandle), myHour)
 
                 If myHour = 250 Then
                     ' BackColor2 gets the same colour so that any gradient paints solid.

@@ -216,4 +216,27 @@ Public Class JobsPodforme7Tests
         End Try
     End Sub
 
+    ' VP "cjenovnik" -> CjenovnikForm, its menu "suspicious prices" (12) with happy hour on for both prices of warehouse 1,
+    ' A2 priced below cost: the colouring leaves each price's happy-hour flag as it was.
+    <Fact>
+    Public Sub PriceListSuspiciousColouringKeepsTheHappyHourFlags()
+        JobsAlatiTests.Sifre()
+        Dim robno = GL_ROBNO
+        GL_ROBNO = 1
+        Try
+            Using f As New MainForm
+                Dim c = Cjenovnik(f)
+                Dim red = Function(s As String) classCjenovnik.cacheSkladCijene.Select("SKC_SKLADISTE=1 AND SKC_SIFRA='" & s & "'")(0)
+                red("A1")("SKC_HAPPYHOUR") = 1S
+                red("A2")("SKC_HAPPYHOUR") = 1S
+                red("A2")("SKC_NC") = 6D
+                c.cboOpcije.EditValue = 12S
+                Assert.Equal({1S, 1S}, {CShort(red("A1")("SKC_HAPPYHOUR")), CShort(red("A2")("SKC_HAPPYHOUR"))})
+                ZatvoriPoruke(Sub() c.Close())
+            End Using
+        Finally
+            GL_ROBNO = robno
+        End Try
+    End Sub
+
 End Class
