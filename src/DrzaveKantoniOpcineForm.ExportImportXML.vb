@@ -153,7 +153,13 @@ Partial Public Class DrzaveKantoniOpcineForm
 
             ' restore data from xml file
             ds = New DataSet("RACUNI_DS")
-            ds.ReadXml(fileName)
+            ' A file that is no XML ends the import with its message; the handler then clears the combo.
+            Try
+                ds.ReadXml(fileName)
+            Catch ex As Exception
+                WarningMessage(ex.Message)
+                Exit Sub
+            End Try
 
             ' sada treba snimiti tabelu u bazu
 

@@ -253,6 +253,26 @@ Public Class JobsKasaOdgovoriTests
         End Try
     End Sub
 
+    ' SIF "Općine" (DrzaveKantoniOpcineForm), option "Import računa XML" with a file that is no XML: its message is shown
+    ' and closed, and the option box is empty again for the next pick.
+    <Fact>
+    Public Sub CodeListsImportOfAFileThatIsNoXmlShowsItsMessage()
+        Dim datoteka = Path.Combine(Path.GetTempPath(), "JobsKasaRacuni_" & Guid.NewGuid().ToString("N") & ".xml")
+        File.WriteAllText(datoteka, "DR_IME;K_KANTON")
+        JobsKnjizenjeTests.Sifre()
+        Try
+            Using f As New MainForm
+                Dim h = f.Handle
+                Dim d = JobsKnjizenjeTests.Pokreni(Of DrzaveKantoniOpcineForm)(f, f.rpSIF, f.SIFOpcine)
+                Assert.Equal(1, UDatoteku(datoteka, Sub() d.cboOpcije.EditValue = 6S))
+                Assert.Null(d.cboOpcije.EditValue)
+                Klik(d.btnIzlaz)
+            End Using
+        Finally
+            File.Delete(datoteka)
+        End Try
+    End Sub
+
     ' ALATI "Fiskalizacija" (FiskalizacijaForm): a device of K1 saved, a technical ticket made from its context menu ("new
     ' CRM": CRMSingle, type products, its kind the program's "Tehnički pregled") with a note; the device opened again
     ' (Izmjeni) lists the ticket under it with its kind, IBFU, date and note.
