@@ -148,8 +148,17 @@ Public Class CjenovnikMapiranjeForm
 
             Dim i As Integer = 0
             ' This needs at least one sheet to have been read; with none, retDS is still Nothing
-            ' here. The list is cleared first, so only the column names of this file are listed.
+            ' here. The lists are cleared first, so only the column names of this file are listed
+            ' and every field is unpaired.
             LBExcel.Items.Clear()
+            LBRezultat.Items.Clear()
+            LBBaza.Items.Clear()
+            For Each st As String In listaBaze
+                LBBaza.Items.Add(st)
+            Next
+            btnSnimi.Enabled = False
+            btnRazduzi.Enabled = False
+            btnMapiraj.Enabled = True
             For i = 0 To retDS.Tables(0).Columns.Count - 1 Step 1
                 LBExcel.Items.Add(retDS.Tables(0).Columns(i).ColumnName)
             Next

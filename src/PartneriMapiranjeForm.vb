@@ -133,6 +133,16 @@ Public Class PartneriMapiranjeForm
             End If
             myConn.Dispose()
 
+            ' A new file starts the mapping afresh: only its columns are listed and every field is unpaired.
+            LBExcel.Items.Clear()
+            LBRezultat.Items.Clear()
+            LBBaza.Items.Clear()
+            For Each lit As String In listaBaze
+                LBBaza.Items.Add(lit)
+            Next
+            btnSnimi.Enabled = False
+            btnRazduzi.Enabled = False
+            btnMapiraj.Enabled = True
             Dim i As Integer = 0
             For i = 0 To retDS.Tables(0).Columns.Count - 1 Step 1
                 LBExcel.Items.Add(retDS.Tables(0).Columns(i).ColumnName)
