@@ -732,15 +732,7 @@ Public Class SQLForm
     Private Sub Save_Data(data() As Byte, isZip As Boolean)
         If cboProcedura.Text = "" Then Exit Sub
 
-        Dim FName As String = ""
-
-        FName = cboProcedura.Text.Replace(" ", "_").Trim
-        If txt1.Visible Then FName = FName + "_" + txt1.Text.Replace(" ", "_").Trim
-        If txt2.Visible Then FName = FName + "_" + txt2.Text.Replace(" ", "_").Trim
-        If txt3.Visible Then FName = FName + "_" + txt3.Text.Replace(" ", "_").Trim
-        If txt4.Visible Then FName = FName + "_" + txt4.Text.Replace(" ", "_").Trim
-        If txt5.Visible Then FName = FName + "_" + txt5.Text.Replace(" ", "_").Trim
-        If txt6.Visible Then FName = FName + "_" + txt6.Text.Replace(" ", "_").Trim
+        Dim FName As String = ImeIzvoza()
 
         Dim saveDialog As New System.Windows.Forms.SaveFileDialog
         If Not isZip Then
@@ -992,15 +984,7 @@ Public Class SQLForm
         If cboProcedura.Text = "" Then Exit Sub
         If GControl.DataSource Is Nothing Then Exit Sub
 
-        Dim FName As String = ""
-
-        FName = cboProcedura.Text.Replace(" ", "_").Trim
-        If txt1.Visible Then FName = FName + "_" + txt1.Text.Replace(" ", "_").Trim
-        If txt2.Visible Then FName = FName + "_" + txt2.Text.Replace(" ", "_").Trim
-        If txt3.Visible Then FName = FName + "_" + txt3.Text.Replace(" ", "_").Trim
-        If txt4.Visible Then FName = FName + "_" + txt4.Text.Replace(" ", "_").Trim
-        If txt5.Visible Then FName = FName + "_" + txt5.Text.Replace(" ", "_").Trim
-        If txt6.Visible Then FName = FName + "_" + txt6.Text.Replace(" ", "_").Trim
+        Dim FName As String = ImeIzvoza()
 
         Dim f As New ExportToExcelForm
         f.myPosiljac = "SQLForm"
@@ -1013,6 +997,11 @@ Public Class SQLForm
         If cboProcedura.Text = "" Then Exit Sub
         If GControl.DataSource Is Nothing Then Exit Sub
 
+        Export_GV_CSV(GView, ImeIzvoza())
+    End Sub
+
+    ''' <summary>The exports' file name: the procedure's name, then each shown parameter's value, spaces as underscores.</summary>
+    Private Function ImeIzvoza() As String
         Dim FName As String = ""
 
         FName = cboProcedura.Text.Replace(" ", "_").Trim
@@ -1022,9 +1011,8 @@ Public Class SQLForm
         If txt4.Visible Then FName = FName + "_" + txt4.Text.Replace(" ", "_").Trim
         If txt5.Visible Then FName = FName + "_" + txt5.Text.Replace(" ", "_").Trim
         If txt6.Visible Then FName = FName + "_" + txt6.Text.Replace(" ", "_").Trim
-
-        Export_GV_CSV(GView, FName)
-    End Sub
+        Return FName
+    End Function
 
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
         If cboProcedura.Text = "" Then Exit Sub
