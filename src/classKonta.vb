@@ -15,6 +15,7 @@ Public Class classKonta
     ''' the last source: 1 file, 2 service.
     ''' </summary>
     Public Shared cacheKonta As New DataTable, cacheKonta_Constructed As Boolean = False, cacheKonta_Datum As Date, cacheKonta_ExpireInDays As Integer = 2, cacheKonta_Tip As Integer = 0, cacheKonta_IdleMinutes As Integer = 1, cacheKonta_Nacin As Int16 = 0
+    Private Shared ReadOnly cacheKonta_Lock As New Object
 
     Private myKonto As String
     Private myNazivKonta As String
@@ -191,19 +192,24 @@ Public Class classKonta
         Try
             ' The call is asynchronous. The cache is updated at once, without waiting for the
             ' server's answer. A refusal or exception in SnimiCallBack queues a reload that
-            ' replaces this local change.
-            proxyCloudSif.BeginSnimi_Konta(gFirmaGUID, isNew, Drow_DS(drow, False), RequestCallBack, proxyCloudSif)
-            If isNew Then
-                ' drow must be a new row from cacheKonta.NewRow that has not been added yet. An
-                ' insert is rolled back only by not adding it, since Begin throws before this
-                ' point.
-                cacheKonta.Rows.Add(drow)
-            Else
-                drow.AcceptChanges()
-            End If
+            ' replaces this local change. The cache is changed under the lock that the reply and
+            ' the refresh take on their pool threads.
+            SyncLock cacheKonta_Lock
+                proxyCloudSif.BeginSnimi_Konta(gFirmaGUID, isNew, Drow_DS(drow, False), RequestCallBack, proxyCloudSif)
+                If isNew Then
+                    ' drow must be a new row from cacheKonta.NewRow that has not been added yet. An
+                    ' insert is rolled back only by not adding it, since Begin throws before this
+                    ' point.
+                    cacheKonta.Rows.Add(drow)
+                Else
+                    drow.AcceptChanges()
+                End If
+            End SyncLock
         Catch ex As Exception
             feedback = False
-            If isNew = False Then drow.RejectChanges()
+            SyncLock cacheKonta_Lock
+                If isNew = False Then drow.RejectChanges()
+            End SyncLock
             proxyCloudSif.Abort()
             GlobalServiceMessage("classKonta-Snimi", ex.ToString)
         End Try
@@ -230,7 +236,9 @@ Public Class classKonta
                 ThreadPool.QueueUserWorkItem(AddressOf QueueKonta, 1)
             Else
                 'Write to cash file
-                WriteCacheXML_Async(cacheKonta, "tblKonta", Now)
+                SyncLock cacheKonta_Lock
+                    WriteCacheXML_Async(cacheKonta, "tblKonta", Now)
+                End SyncLock
             End If
         Catch ex As Exception
             ThreadPool.QueueUserWorkItem(AddressOf QueueKonta, 0)
@@ -279,14 +287,16 @@ Public Class classKonta
                 ' After a refused delete the cache is refreshed incrementally (Tip 2).
                 ThreadPool.QueueUserWorkItem(AddressOf QueueKonta, 2)
             Else
-                Dim drow As DataRow = cacheKonta.Rows.Find(Konto)
-                If drow IsNot Nothing Then
-                    cacheKonta.Rows.Remove(drow)
-                    cacheKonta.AcceptChanges()
-                    ' The cache file is rewritten, even when the last account is removed.
-                    'Write to cash file
-                    WriteCacheXML_Async(cacheKonta, "tblKonta", Now)
-                End If
+                SyncLock cacheKonta_Lock
+                    Dim drow As DataRow = cacheKonta.Rows.Find(Konto)
+                    If drow IsNot Nothing Then
+                        cacheKonta.Rows.Remove(drow)
+                        cacheKonta.AcceptChanges()
+                        ' The cache file is rewritten, even when the last account is removed.
+                        'Write to cash file
+                        WriteCacheXML_Async(cacheKonta, "tblKonta", Now)
+                    End If
+                End SyncLock
             End If
         Catch ex As Exception
             feedback = False
@@ -354,6 +364,8 @@ Public Class classKonta
     Public Shared Sub QueueKonta(ByVal Tip As Integer)
         Dim dfDateTimeTemp As Date, i As Int32 = 0, refetch As Boolean = False
 
+        ' One refresh at a time, and none while Snimi, SnimiCallBack or Brisi change the cache.
+        SyncLock cacheKonta_Lock
         cacheKonta_Tip = Tip
 
         ' Tip 3 only reads the cache file and never calls the service. If no file exists it
@@ -522,8 +534,11 @@ Public Class classKonta
             End If
             dsSet.Dispose()
             'Osvjezavanje modula
-            If fmain IsNot Nothing Then fmain.PrikazProgresaOsvjezavanja("Konta")
+            ' Shown from another pool thread: its Invoke waits for the UI thread, which may itself
+            ' be waiting for the lock held here.
+            If fmain IsNot Nothing Then ThreadPool.QueueUserWorkItem(Sub(o) fmain.PrikazProgresaOsvjezavanja("Konta"))
         End If
+        End SyncLock
 
     End Sub
     ''' <summary>
