@@ -472,6 +472,11 @@ Partial Public Class BuildPonudeForm
         PonudaStavkeNorme.P05KoefMas = 1
         PonudaStavkeNorme.Snimi(True, Msg)
         PonudaStavkeNorme.Dispose()
+        ' A refused link is shown and stays out of the grid.
+        If Not String.IsNullOrWhiteSpace(Msg) Then
+            WarningMessage(Msg)
+            Exit Sub
+        End If
 
         Dim dr As DataRow
         dr = CType(GCNorme.DataSource, DataTable).NewRow()
