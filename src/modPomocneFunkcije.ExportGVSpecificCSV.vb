@@ -224,7 +224,7 @@ Partial Module modPomocneFunkcije
                         ' (null, 5, "a") gives " ;5;a".
                         If sResult = "" Then
                             If NullToPrazno(GV.GetRowCellValue(CtrRow, GV.VisibleColumns(CtrCol))) <> "" Then
-                                sResult = PromjeniEnteruPrazno(CStr(GV.GetRowCellValue(CtrRow, GV.VisibleColumns(CtrCol))))
+                                sResult = CsvUNavodnicima(PromjeniEnteruPrazno(CStr(GV.GetRowCellValue(CtrRow, GV.VisibleColumns(CtrCol)))), Deli)
                                 If sResult = "" Then
                                     sResult = " "
                                 End If
@@ -233,7 +233,7 @@ Partial Module modPomocneFunkcije
                             End If
                         Else
                             If NullToPrazno(GV.GetRowCellValue(CtrRow, GV.VisibleColumns(CtrCol))) <> "" Then
-                                sResult = sResult & Deli & PromjeniEnteruPrazno(CStr(GV.GetRowCellValue(CtrRow, GV.VisibleColumns(CtrCol))))
+                                sResult = sResult & Deli & CsvUNavodnicima(PromjeniEnteruPrazno(CStr(GV.GetRowCellValue(CtrRow, GV.VisibleColumns(CtrCol)))), Deli)
                             Else
                                 sResult = sResult & Deli
                             End If
@@ -306,7 +306,7 @@ Partial Module modPomocneFunkcije
                         ' so the later commas stay aligned with their columns.
                         If sResult = "" Then
                             If NullToPrazno(GV.GetRowCellValue(CtrRow, GV.VisibleColumns(CtrCol))) <> "" Then
-                                sResult = PromjeniEnteruPrazno(CStr(GV.GetRowCellValue(CtrRow, GV.VisibleColumns(CtrCol))))
+                                sResult = CsvUNavodnicima(PromjeniEnteruPrazno(CStr(GV.GetRowCellValue(CtrRow, GV.VisibleColumns(CtrCol)))), ",")
                                 If sResult = "" Then
                                     sResult = " "
                                 End If
@@ -315,7 +315,7 @@ Partial Module modPomocneFunkcije
                             End If
                         Else
                             If NullToPrazno(GV.GetRowCellValue(CtrRow, GV.VisibleColumns(CtrCol))) <> "" Then
-                                sResult = sResult & "," & PromjeniEnteruPrazno(CStr(GV.GetRowCellValue(CtrRow, GV.VisibleColumns(CtrCol))))
+                                sResult = sResult & "," & CsvUNavodnicima(PromjeniEnteruPrazno(CStr(GV.GetRowCellValue(CtrRow, GV.VisibleColumns(CtrCol)))), ",")
                             Else
                                 sResult = sResult & ","
                             End If
@@ -349,6 +349,15 @@ Partial Module modPomocneFunkcije
             System.IO.File.WriteAllBytes(SaveFileDialog1.FileName, MyData)
         End If
     End Sub
+
+    ''' <summary>
+    ''' A value holding the separator is written in double quotes, its own quotes doubled, so a reader keeps it in one
+    ''' column: 12,5 with "," gives "12,5".
+    ''' </summary>
+    Private Function CsvUNavodnicima(ByVal Vrijednost As String, ByVal Deli As String) As String
+        If Vrijednost.Contains(Deli) Then Return """" & Vrijednost.Replace("""", """""") & """"
+        Return Vrijednost
+    End Function
 
     ''' <summary>
     ''' Removes characters that break bracketed column names and @ parameter names, and maps local

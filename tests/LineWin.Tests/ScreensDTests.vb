@@ -255,6 +255,26 @@ Public Class ScreensDTests
         File.Delete(csv)
     End Sub
 
+    ' SQLForm's options "Export CSV (UF)" (7) and "Export CSV (,)" (13) write a value holding a comma in double quotes, so
+    ' it stays one column: "Voce, svjeze",120.
+    <Fact>
+    Public Sub SQLFormCommaCSVKeepsAValueWithACommaInOneColumn()
+        Dim csv = Path.Combine(Path.GetTempPath(), "sqlcsv_" & Guid.NewGuid.ToString("N") & ".csv")
+        Using f As New SQLForm
+            f.Show()
+            f.cboProcedura.Properties.DataSource = ScreensDServer.T("Procedure", {"NAME", "FNAME"}, {"us_Prodaja", "Prodaja"})
+            f.cboProcedura.Properties.ValueMember = "NAME" : f.cboProcedura.Properties.DisplayMember = "FNAME"
+            f.cboProcedura.EditValue = "us_Prodaja"
+            f.GControl.DataSource = ScreensDServer.T("Rezultat", {"Grupa", "Iznos"}, {"Voce, svjeze", 120D}, {"Povrce", 80D})
+            Assert.Equal(1, JobsAlati2Tests.UpisiUProzor(csv, Sub() f.cboOpcije.EditValue = 7S))
+            Assert.Equal({"""Voce, svjeze"",120", "Povrce,80"}, File.ReadAllLines(csv))
+            File.Delete(csv)
+            Assert.Equal(1, JobsAlati2Tests.UpisiUProzor(csv, Sub() f.cboOpcije.EditValue = 13S))
+            Assert.Equal({"Grupa,Iznos", """Voce, svjeze"",120", "Povrce,80"}, File.ReadAllLines(csv))
+        End Using
+        File.Delete(csv)
+    End Sub
+
     <Fact>
     Public Sub KanaliFormAddsAChannel()
         Using f As New KanaliForm With {.myTip = 0}
