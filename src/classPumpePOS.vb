@@ -375,9 +375,9 @@ Public Class classPumpePOS
         Dim tokeni() As String
         Dim sifraGoriva As String = ""
         Dim cntr As Integer = 0
-        ' Only a read that does not throw counts toward the 15 attempts. Each such read, empty or
-        ' not, is followed by another 500 ms wait. After 15 empty reads retval stays empty and the
-        ' Else branch runs.
+        ' Every read, whether it throws or not, counts toward the 15 attempts and is followed by
+        ' another 500 ms wait. After 15 reads that give nothing retval stays empty and the Else
+        ' branch runs.
         Do While retval = ""
             'ako nije uspio pokusaj u nekoliko navrata pa nastavi
             Try
@@ -390,8 +390,11 @@ Public Class classPumpePOS
                 Do While Date.Now < EndTime 'vremenska pauza od 500 mSec da se zavrsi upis u fajl 
                 Loop
             Catch ex As Exception
-                ' The logged count is the number of reads that succeeded before this failure.
+                ' The logged count is the number of reads made before this failure.
                 ErrorLog("classPumpePOS", "fswIn_Created", cntr & "---" & ex.Message)
+                cntr = cntr + 1
+                If cntr >= 15 Then Exit Do
+                Threading.Thread.Sleep(500)
             End Try
         Loop
 

@@ -328,6 +328,17 @@ Public Class JobsKasaTests
         Assert.Equal("1/2//0/FREEP", PorukaPumpi("fswIn_Renamed", e))
     End Sub
 
+    ' The dispense file of pump 01 and nozzle 2 is gone when the watcher's event is handled: the till gives up after its
+    ' fifteen reads, about eight seconds, instead of rereading the file for ever.
+    <Fact>
+    Public Sub PumpsStopReadingADispenseFileThatIsGone()
+        Using p As New classPumpePOS(Nothing, "")
+            Dim e As New FileSystemEventArgs(WatcherChangeTypes.Created, Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N")), "point_01_2.TXT")
+            Dim citanje = System.Threading.Tasks.Task.Run(Sub() GetType(classPumpePOS).GetMethod("fswIn_Created", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(p, New Object() {Nothing, e}))
+            Assert.True(citanje.Wait(20000))
+        End Using
+    End Sub
+
     ' Runs the pumps' watcher event (classPumpePOS) for a till's form that takes the pumps' input: gives what the form
     ' was sent, pump/nozzle/fuel/litres/message.
     Private Shared Function PorukaPumpi(ByVal dogadjaj As String, ByVal e As EventArgs) As String
