@@ -459,9 +459,8 @@ Public Class classPumpePOS
                 CallClient("Input", Pumpa, Pistolj, sifraGoriva, litri, cijena, iznos, 0, 0, 0, "WORKP" & e.FullPath)
             End If
         Else
-            'GREŠKA U FAJLOVIMA VELIKA: obradi sve pumpe bez goriva pa pobrisi fajlove iz foldera
-            '##############################################################################
-            CallClient("Input", 11, 2, 1, 100, 100, 100, 0, 0, 0, "WORKP" & e.FullPath)
+            ' The file gave nothing in 15 reads: the form gets an error, not a sale.
+            CallClient("Input", 0, 0, "", 0, 0, 0, 0, 0, 0, "ERROR:Nije pročitana datoteka točenja goriva " & e.FullPath)
 
         End If
     End Sub

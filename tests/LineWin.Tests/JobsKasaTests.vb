@@ -339,6 +339,17 @@ Public Class JobsKasaTests
         End Using
     End Sub
 
+    ' The dispense file of pump 01 and nozzle 2 stays empty through the till's fifteen reads: the till gets an error
+    ' naming the file, and no sale.
+    <Fact>
+    Public Sub PumpsEmptyDispenseFileGivesAnErrorAndNoSale()
+        Dim folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName
+        File.WriteAllText(Path.Combine(folder, "point_01_2.TXT"), "")
+        Dim e As New FileSystemEventArgs(WatcherChangeTypes.Created, folder, "point_01_2.TXT")
+        Assert.Equal("0/0//0/ERROR:Nije pročitana datoteka točenja goriva " & e.FullPath, PorukaPumpi("fswIn_Created", e))
+        Directory.Delete(folder, True)
+    End Sub
+
     ' Runs the pumps' watcher event (classPumpePOS) for a till's form that takes the pumps' input: gives what the form
     ' was sent, pump/nozzle/fuel/litres/message.
     Private Shared Function PorukaPumpi(ByVal dogadjaj As String, ByVal e As EventArgs) As String
