@@ -32,9 +32,8 @@ Partial Public Class POSForm
                     lbnKupac.Text = myKupac.NazivKupca
                 ElseIf GetKasa.UnosPartnera = 1 Then
                     txtKupac.Text = myKupac.Primalac
-                    ' Rows.Find looks up the primary key of cachePartneri, so the recipient must
-                    ' be in the cached partners.
-                    lbnKupac.Text = classPartneri.cachePartneri.Rows.Find(myKupac.Primalac).Item("P_NAZIV")
+                    ' A recipient that is not in the cached partners shows no name.
+                    lbnKupac.Text = NullToPrazno(classPartneri.cachePartneri.Rows.Find(myKupac.Primalac)?.Item("P_NAZIV"))
                 End If
             End If
 
