@@ -31,16 +31,15 @@ Public Class classSSSingle
             Else
                 GetNalogDatum = FormatDateTime(_datum, DateFormat.ShortDate)
             End If
-            Dim findView As DataView = New DataView(classSSDnevni.cachoSSMaster) With {.RowFilter = "SSM_VN='" & _vn & "' AND SSM_NALOG='" & _nalog & "'"}
-            ' The first matching row wins. Unlike ProvjeraDatumaNaloga, this filter has no year
-            ' condition.
+            Dim findView As DataView = New DataView(classSSDnevni.cachoSSMaster) With {.RowFilter = "SSM_VN='" & _vn & "' AND SSM_NALOG='" & _nalog & "' AND " & RowFilterGodina("SSM_DATNALOG", Godina)}
+            ' The first matching row of the year wins, as in ProvjeraDatumaNaloga.
             If findView.Count > 0 Then GetNalogDatum = CDate(findView(0).Item("SSM_DATNALOG").ToString)
         End If
     End Function
 
     ''' <summary>
-    ''' Returns "" when offline and the cache is missing, empty or has no order of this type, so
-    ''' callers must handle an empty number.
+    ''' Returns "" when offline and the cache is missing, empty or has no order of this type in the
+    ''' user's year, so callers must handle an empty number.
     ''' </summary>
     Friend Shared Function GetZadnjiNalog(ByVal vrstaNaloga As String) As String
         GetZadnjiNalog = ""
@@ -65,9 +64,9 @@ Public Class classSSSingle
             End If
         Else
             If classSSDnevni.cachoSSMaster IsNot Nothing AndAlso classSSDnevni.cachoSSMaster.Rows.Count > 0 Then
-                ' The sort is on text, so the highest number comes first only while all numbers
-                ' are six digits wide.
-                Dim findView As DataView = New DataView(classSSDnevni.cachoSSMaster) With {.RowFilter = "SSM_VN='" & vrstaNaloga & "'", .Sort = "SSM_NALOG DESC"}
+                ' Only the user's year counts, as online. The sort is on text, so the highest
+                ' number comes first only while all numbers are six digits wide.
+                Dim findView As DataView = New DataView(classSSDnevni.cachoSSMaster) With {.RowFilter = "SSM_VN='" & vrstaNaloga & "' AND " & RowFilterGodina("SSM_DATNALOG", gUserGodina), .Sort = "SSM_NALOG DESC"}
                 If findView.Count > 0 Then
                     GetZadnjiNalog = findView(0).Item("SSM_NALOG").ToString
                     ' The number must be numeric or CInt throws. For example, "000041" becomes 42

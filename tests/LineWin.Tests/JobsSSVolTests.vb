@@ -119,6 +119,37 @@ Public Class JobsSSVolTests
         End Using
     End Sub
 
+    ' Offline, the journal's local table holds orders 40-000001 and 40-000007 of last year and 40-000001 of this year: a
+    ' new order of type 40 gets number 000002, and order 000001 gets this year's date.
+    <Fact>
+    Public Sub FixedAssetsOrderOfflineTakesItsNumberAndDateFromTheUsersYear()
+        classSSDnevni.cachoSSMaster_CreateStructure()
+        Using f As New MainForm
+            Dim d = Pokreni(Of SSDnevniForm)(f, f.rpSiS, f.SSUnosPodataka)
+            Klik(d.btnNovi)
+            Dim s = Ucitaj(f.MdiChildren.OfType(Of SSSingleForm)().Single())
+            Dim redovi = {classSSDnevni.cachoSSMaster.Rows.Add(-3, "40", "000001", New Date(gUserGodina - 1, 12, 30)),
+                          classSSDnevni.cachoSSMaster.Rows.Add(-2, "40", "000007", New Date(gUserGodina - 1, 12, 30)),
+                          classSSDnevni.cachoSSMaster.Rows.Add(-1, "40", "000001", New Date(gUserGodina, 2, 3))}
+            gOnlineOffLine = OnlineOffLine.OffLine
+            Try
+                s.LookUpVN.EditValue = "40"
+                NapustiPolje(s.LookUpVN)
+                Assert.Equal("000002", s.txtBrojNaloga.Text)
+                s.txtBrojNaloga.Text = "000001"
+                NapustiPolje(s.txtBrojNaloga)
+                Assert.Equal(New Date(gUserGodina, 2, 3), CDate(s.deDatumNaloga.Text))
+            Finally
+                gOnlineOffLine = OnlineOffLine.OnLine
+                For Each r In redovi
+                    classSSDnevni.cachoSSMaster.Rows.Remove(r)
+                Next
+            End Try
+            s.Close()
+            d.Close()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub VolunteersPayrollSavesTwoMonthsAndClearsAnUnknownAccount()
         Using f As New MainForm
