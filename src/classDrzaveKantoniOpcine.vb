@@ -454,9 +454,9 @@ Public Class classDrzaveKantoniOpcine
             End If
         End If
         ' Offline, stop with whatever came from disk; the cache is Nothing here if no file was
-        ' found.
+        ' found, and then it does not count as constructed, so that a later refresh loads it whole.
         If gOnlineOffLine = OnlineOffLine.OffLine Then
-            cacheGradovi_Constructed = True
+            cacheGradovi_Constructed = cacheGradovi IsNot Nothing
             Return
         End If
         ' For Tip 1 the date stays DateTime.MinValue and dql stays empty.
@@ -606,7 +606,7 @@ Public Class classDrzaveKantoniOpcine
             End If
         End If
         If gOnlineOffLine = OnlineOffLine.OffLine Then
-            cacheKantoni_Constructed = True
+            cacheKantoni_Constructed = cacheKantoni IsNot Nothing
             Return
         End If
         Dim DatumZaProvjeru As DateTime = Nothing
@@ -731,7 +731,7 @@ Public Class classDrzaveKantoniOpcine
             End If
         End If
         If gOnlineOffLine = OnlineOffLine.OffLine Then
-            cacheDrzave_Constructed = True
+            cacheDrzave_Constructed = cacheDrzave IsNot Nothing
             Return
         End If
         Dim DatumZaProvjeru As DateTime = Nothing

@@ -832,6 +832,20 @@ Public Class JobsSifTests
         Assert.NotNull(classKonta.cacheKonta.Rows.Find("2020"))
     End Sub
 
+    ' A start without the server and without the cache files of the countries, cantons and cities (QueueDrzave,
+    ' QueueKantoni, QueueGradovi 0 offline), then a refresh online (1): the three are loaded.
+    <Fact>
+    Public Sub DrzaveKantoniGradoviAStartOfflineWithoutTheCacheFilesLoadsThemOnceOnline()
+        Sacekaj()
+        BezServeraIDatoteke("tblDrzave", Sub() classDrzaveKantoniOpcine.QueueDrzave(0))
+        BezServeraIDatoteke("tblKantoni", Sub() classDrzaveKantoniOpcine.QueueKantoni(0))
+        BezServeraIDatoteke("tblGradovi", Sub() classDrzaveKantoniOpcine.QueueGradovi(0))
+        classDrzaveKantoniOpcine.QueueDrzave(1) : classDrzaveKantoniOpcine.QueueKantoni(1) : classDrzaveKantoniOpcine.QueueGradovi(1)
+        Assert.True(classDrzaveKantoniOpcine.cacheDrzave.Columns.Contains("DRZAVA_ID"))
+        Assert.True(classDrzaveKantoniOpcine.cacheKantoni.Columns.Contains("KANTON_ID"))
+        Assert.True(classDrzaveKantoniOpcine.cacheGradovi.Columns.Contains("GRAD_ID"))
+    End Sub
+
     ''' <summary>A start without the server and without the table's cache file: the file deleted, then the refresh run offline.</summary>
     Private Shared Sub BezServeraIDatoteke(ByVal tabela As String, ByVal osvjezi As Action)
         IO.File.Delete(String.Format("{0}{1}\{2}.xml", gMyDocFolder, gFirmaGUID, tabela).Replace("\", IO.Path.DirectorySeparatorChar))
