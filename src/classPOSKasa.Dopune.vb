@@ -193,8 +193,9 @@ Partial Public Class classPOSKasa
         End If
         Dim dr As DataRow = ds.Tables("Zaglavlje").Rows(0)
         If CShort(dr("Skladiste")) <> Skladiste OrElse CShort(dr("Kasa")) <> Kasa Then Return New DataTable("POSKasa")
-        ' Boxed, so that FieldInfo.SetValue changes this copy of the structure.
-        Dim kupacBox As Object = New KupacPrimalacStrukturaPOS
+        ' Boxed as ValueType, so that FieldInfo.SetValue changes this copy of the structure (VB hands
+        ' SetValue a copy of a structure held in an Object variable).
+        Dim kupacBox As ValueType = New KupacPrimalacStrukturaPOS
         For Each f As Reflection.FieldInfo In GetType(KupacPrimalacStrukturaPOS).GetFields()
             If ds.Tables("Zaglavlje").Columns.Contains(f.Name) AndAlso Not IsDBNull(dr(f.Name)) Then f.SetValue(kupacBox, dr(f.Name))
         Next

@@ -259,4 +259,54 @@ Public Class JobsPOSTests
         End Try
     End Sub
 
+    ' MP "POS kasa" showing the recipient (UnosPartnera 1): milk for buyer K1 is parked, K1 leaves the cached partners
+    ' (deleted meanwhile), and the parked receipt is taken back: its line and K1's code come back, with no name.
+    <Fact>
+    Public Sub POSTillTakesBackAParkedReceiptWhoseRecipientIsNoLongerCached()
+        Const kljuc As String = "Software\lorneTra\LineWin"
+        Using rk = Registry.CurrentUser.CreateSubKey(kljuc)
+            rk.SetValue("ELPOSProdavnica", "2")
+            rk.SetValue("ELPOSKasa", "1")
+        End Using
+        Try
+            Assert.Equal(0, ZatvoriPoruke(Sub()
+                                              Ucitaj()
+                                              InicijalizacijaPosKase()
+                                          End Sub))
+            GetKasa.UnosPartnera = 1
+            Dim k1 = classPartneri.cachePartneri.NewRow()
+            k1("P_SIFRA") = "K1" : k1("P_NAZIV") = "Kupac K1" : k1("P_TIP") = "1" : k1("P_Aktivno") = 1
+            classPartneri.cachePartneri.Rows.Add(k1)
+            Using f As New MainForm
+                Dim kasa = Otvori(Of POSForm)(f, f.rpMP, f.btnMPPOS)
+                Assert.Equal(0, ZatvoriPoruke(Sub() Ucitana(kasa)))
+                Dim klik = Sub(b As Object) b.GetType().GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b, New Object() {Nothing})
+                GetType(Control).GetMethod("OnGotFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(kasa.txtSifra, New Object() {EventArgs.Empty})
+                Assert.Empty(Poruke(Sub()
+                                        Unesi(kasa.txtKupac, "K1")
+                                        Unesi(kasa.txtSifra, "A1")
+                                        klik(kasa.btnUMemoriju)
+                                    End Sub))
+                Assert.Equal(0, CType(kasa.GCC.DataSource, DataTable).Rows.Count)
+                Dim k1Vrijednosti = k1.ItemArray
+                classPartneri.cachePartneri.Rows.Remove(k1)
+                Assert.Empty(Poruke(Sub() klik(kasa.btnIzMemorije)))
+                Assert.Equal(1, CType(kasa.GCC.DataSource, DataTable).Rows.Count)
+                Assert.Equal("K1", kasa.txtKupac.Text)
+                Assert.Equal("", kasa.lbnKupac.Text)
+                Assert.True(kasa.btnPrint.Enabled)
+                ' Closed as a window (its FormClosed frees the main window's till for the next test), K1 cached again
+                ' for the recipient's field that the close validates.
+                Dim k1Opet = classPartneri.cachePartneri.Rows.Add(k1Vrijednosti)
+                Dim h = kasa.Handle
+                kasa.Close()
+                classPartneri.cachePartneri.Rows.Remove(k1Opet)
+                Assert.Null(fPOSKasa)
+            End Using
+        Finally
+            Registry.CurrentUser.OpenSubKey(kljuc, True)?.DeleteValue("ELPOSProdavnica", False)
+            Registry.CurrentUser.OpenSubKey(kljuc, True)?.DeleteValue("ELPOSKasa", False)
+        End Try
+    End Sub
+
 End Class
