@@ -781,7 +781,7 @@ Public Class EvidencijaSerBrForm
                     If myTIP = 3 Then
                         'ako se prenosi kolicina po roku, provjerava se za rok, ne betz
                         If CDate(iGV2.GetRowCellValue(i, colSB_ROK2)) = CDate(drR("SB_ROK")) Then
-                            stanje = stanje + iGV2.GetRowCellValue(i, colSB_STANJE2)
+                            stanje = drR("SB_STANJE") + iGV2.GetRowCellValue(i, colSB_STANJE2)
                             iGV2.SetRowCellValue(i, colSB_STANJE2, stanje)
                             iGV2.SetRowCellValue(i, colSB_SIFRA2, GVSta.GetFocusedRowCellValue(colRMS_SIFRA))
                             iGV2.GetDataRow(i).Item("SB_STANJE") = stanje
@@ -798,7 +798,7 @@ Public Class EvidencijaSerBrForm
                                 If String.Compare(iGV2.GetRowCellValue(i, colSB_CT2), drR("SB_CT"), True) <> 0 Then
                                     Continue For
                                 End If
-                                stanje = stanje + iGV2.GetRowCellValue(i, colSB_STANJE2)
+                                stanje = drR("SB_STANJE") + iGV2.GetRowCellValue(i, colSB_STANJE2)
                                 iGV2.SetRowCellValue(i, colSB_STANJE2, stanje)
                                 iGV2.SetRowCellValue(i, colSB_SIFRA2, GVSta.GetFocusedRowCellValue(colRMS_SIFRA))
                                 iGV2.GetDataRow(i).Item("SB_STANJE") = stanje
@@ -807,7 +807,7 @@ Public Class EvidencijaSerBrForm
                                 foundRow = True
                                 Exit For
                             End If
-                            stanje = stanje + iGV2.GetRowCellValue(i, colSB_STANJE2)
+                            stanje = drR("SB_STANJE") + iGV2.GetRowCellValue(i, colSB_STANJE2)
                             iGV2.SetRowCellValue(i, colSB_STANJE2, stanje)
                             iGV2.SetRowCellValue(i, colSB_SIFRA2, GVSta.GetFocusedRowCellValue(colRMS_SIFRA))
                             iGV2.GetDataRow(i).Item("SB_STANJE") = stanje
