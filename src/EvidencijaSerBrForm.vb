@@ -901,6 +901,11 @@ Public Class EvidencijaSerBrForm
         If Kolicina > stanje Then
             Kolicina = stanje
         End If
+        ' An outgoing serial taken from a stock row takes no more than that row holds, unless
+        ' ImaLicencuCipeleSlobodno lets serials go out beyond their stock.
+        If Not isUlazi AndAlso dodajRowIndex <> -1 AndAlso Not ImaLicencuCipeleSlobodno() AndAlso Kolicina > gvSerBr1.GetRowCellValue(dodajRowIndex, colSB_STANJE) Then
+            Kolicina = gvSerBr1.GetRowCellValue(dodajRowIndex, colSB_STANJE)
+        End If
         Dim newStanje As Decimal
         Dim foundRow As Boolean = False
 

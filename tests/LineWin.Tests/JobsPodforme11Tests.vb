@@ -94,4 +94,15 @@ Public Class JobsPodforme11Tests
                        End Sub)
     End Sub
 
+    ' A2's line (10): S-2 typed with 5, more than its 2 in stock: the 2 are taken and S-2 leaves the stock.
+    <Fact>
+    Public Sub TypedNumberTakesNoMoreThanItsStock()
+        NaLiniji("A2", Sub(s)
+                           s.ceSerBrKol.EditValue = 5D
+                           JobsPOSTests.Unesi(s.txtSerBrSerijski, "S-2")
+                           Assert.Equal(0, ZatvoriPoruke(Sub() Klik(s.btnSerBrPrenesi)))
+                           Assert.Equal({"S-2|2", ""}, Brojevi(s))
+                       End Sub)
+    End Sub
+
 End Class
