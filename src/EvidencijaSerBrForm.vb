@@ -1409,10 +1409,10 @@ Public Class EvidencijaSerBrForm
                 ' comes from the last segment.
                 Dim artBarKod As String = cola.Item(0).ToString.Substring(3)
                 Dim serijski As String = cola.Item(1).ToString.Substring(3)
-                ' The third segment must be exactly yyMMdd. ParseExact raises FormatException for
-                ' any other form.
-                Dim rok As Object = Date.ParseExact(cola.Item(2).ToString.Substring(3), "yyMMdd", Nothing)
-                If IsDate(rok) Then
+                ' The third segment must be exactly yyMMdd. Any other form, or a day that does not
+                ' exist, leaves the expiry date as it is.
+                Dim rok As Date
+                If Date.TryParseExact(cola.Item(2).ToString.Substring(3), "yyMMdd", Nothing, Globalization.DateTimeStyles.None, rok) Then
                     deRokTrajanja.EditValue = FormatDateTime(rok, DateFormat.ShortDate)
                 End If
 

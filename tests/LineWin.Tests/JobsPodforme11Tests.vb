@@ -105,4 +105,16 @@ Public Class JobsPodforme11Tests
                        End Sub)
     End Sub
 
+    ' A scanned code (01 article, 10 number, 15 date) whose date is no day (25-01-00): the number is read, the date left empty.
+    <Fact>
+    Public Sub ScannedCodeWithoutAValidDateGivesItsNumber()
+        NaLiniji("A1", Sub(s)
+                           ' The barcodes, which the start loads with the articles (the scan's article is looked up among them).
+                           classArtikal.QueueArtikalBarkodovi(1)
+                           JobsPOSTests.Unesi(s.txtSerBrSerijski, "(01)123(10)L-7(15)250100")
+                           Assert.Equal("L-7", s.txtSerBrSerijski.Text)
+                           Assert.Null(s.deRokTrajanja.EditValue)
+                       End Sub)
+    End Sub
+
 End Class
