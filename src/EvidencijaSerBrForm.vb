@@ -1068,7 +1068,10 @@ Public Class EvidencijaSerBrForm
                 End If
             Next
             If Not foundRow Then
+                ' The right row has no RMS_SIFRA, so the imported row takes the line's article,
+                ' which the left grid is filtered by.
                 dtSerBr1.ImportRow(drR)
+                dtSerBr1.Rows(dtSerBr1.Rows.Count - 1)("RMS_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
             End If
         End If
 

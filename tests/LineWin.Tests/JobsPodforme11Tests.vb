@@ -117,4 +117,15 @@ Public Class JobsPodforme11Tests
                        End Sub)
     End Sub
 
+    ' A1's line: S-1 double-clicked over and back: the stock lists it again with its 1.
+    <Fact>
+    Public Sub NumberDoubleClickedBackIsInStockAgain()
+        NaLiniji("A1", Sub(s)
+                           KlikNaRed(s.GCSerBr1, True)
+                           Assert.Equal({"S-1|1", ""}, Brojevi(s))
+                           KlikNaRed(s.GCSerBr2, True)
+                           Assert.Equal({"", "S-1|1"}, Brojevi(s))
+                       End Sub)
+    End Sub
+
 End Class
