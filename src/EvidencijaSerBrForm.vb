@@ -1143,6 +1143,7 @@ Public Class EvidencijaSerBrForm
                 Else
                     workRow("SB_ROK") = DBNull.Value
                 End If
+                workRow("RMS_SIFRA") = GVSta.GetFocusedRowCellValue(colRMS_SIFRA)
                 dtSerBr1.Rows.Add(workRow)
             End If
         End If

@@ -128,4 +128,17 @@ Public Class JobsPodforme11Tests
                        End Sub)
     End Sub
 
+    ' A2's line: S-2 double-clicked over (2), 1 of it given back with the return button: the stock lists the 1.
+    <Fact>
+    Public Sub NumberGivenBackWithTheButtonIsInStockAgain()
+        NaLiniji("A2", Sub(s)
+                           KlikNaRed(s.GCSerBr1, True)
+                           Assert.Equal({"S-2|2", ""}, Brojevi(s))
+                           KlikNaRed(s.GCSerBr2)
+                           s.ceSerBrKol.EditValue = 1D
+                           Klik(s.btnSerBrVrati)
+                           Assert.Equal({"S-2|1", "S-2|1"}, Brojevi(s))
+                       End Sub)
+    End Sub
+
 End Class
