@@ -1092,6 +1092,8 @@ Public Class EvidencijaSerBrForm
     Private Sub VratiSerBr(ByVal Serijski As String, ByVal Kolicina As Decimal, ByVal Garancija As String, ByVal RokTrajanja As Date)
         ' Needs a right-grid row chosen by click or Enter.
         If vratiRowIndex = -1 Then Exit Sub
+        ' No more goes back than the chosen right row holds.
+        If Kolicina > gvSerBr2.GetRowCellValue(vratiRowIndex, colSB_STANJE2) Then Kolicina = gvSerBr2.GetRowCellValue(vratiRowIndex, colSB_STANJE2)
         Dim iGV1 As DevExpress.XtraGrid.Views.Grid.GridView = GCSerBr1.FocusedView
         Dim newStanje As Decimal
         Dim foundRow As Boolean = False

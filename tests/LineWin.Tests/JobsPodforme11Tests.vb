@@ -128,16 +128,19 @@ Public Class JobsPodforme11Tests
                        End Sub)
     End Sub
 
-    ' A2's line: S-2 double-clicked over (2), 1 of it given back with the return button: the stock lists the 1.
+    ' A2's line: S-2 double-clicked over (2), 1 of it given back with the return button, then 5 typed for the 1 left: the
+    ' stock lists the 1, then the 2 and the line none (not 6 and -4).
     <Fact>
     Public Sub NumberGivenBackWithTheButtonIsInStockAgain()
         NaLiniji("A2", Sub(s)
                            KlikNaRed(s.GCSerBr1, True)
                            Assert.Equal({"S-2|2", ""}, Brojevi(s))
-                           KlikNaRed(s.GCSerBr2)
-                           s.ceSerBrKol.EditValue = 1D
-                           Klik(s.btnSerBrVrati)
-                           Assert.Equal({"S-2|1", "S-2|1"}, Brojevi(s))
+                           For Each par In {({1D, "S-2|1", "S-2|1"}), ({5D, "", "S-2|2"})}
+                               KlikNaRed(s.GCSerBr2)
+                               s.ceSerBrKol.EditValue = par(0)
+                               Klik(s.btnSerBrVrati)
+                               Assert.Equal({par(1), par(2)}, Brojevi(s))
+                           Next
                        End Sub)
     End Sub
 
