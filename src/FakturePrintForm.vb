@@ -1372,22 +1372,28 @@ Public Class FakturePrintForm
 
 
                         s = sd.Substring(ixa + 1, ixb - ixa - 1)
-                        ' Integer.Parse throws on anything but a whole number. An exception here
-                        ' leaves the handler before fswIn.Dispose.
-                        classRMZag.Faktura_UbaciBF(myFazID, Integer.Parse(s))
-                        If _SetBFCallback IsNot Nothing Then
-                            _SetBFCallback.Invoke(s)
+                        ' Anything but a whole number is not stored, and the handler still ends
+                        ' with fswIn.Dispose.
+                        Dim fb As Integer = -1
+                        If Integer.TryParse(s, fb) Then
+                            classRMZag.Faktura_UbaciBF(myFazID, fb)
+                            If _SetBFCallback IsNot Nothing Then
+                                _SetBFCallback.Invoke(s)
+                            End If
+                            myBF = s
                         End If
-                        myBF = s
                     Else
                         s = sd.Substring(ixb)
                         ix = s.IndexOf(";")
                         s = s.Substring(1, ix - 1)
-                        classRMZag.Faktura_UbaciBF(myFazID, Integer.Parse(s))
-                        If _SetBFCallback IsNot Nothing Then
-                            _SetBFCallback.Invoke(s)
+                        Dim fb As Integer = -1
+                        If Integer.TryParse(s, fb) Then
+                            classRMZag.Faktura_UbaciBF(myFazID, fb)
+                            If _SetBFCallback IsNot Nothing Then
+                                _SetBFCallback.Invoke(s)
+                            End If
+                            myBF = s
                         End If
-                        myBF = s
                     End If
                 End If
             End If
@@ -1397,8 +1403,7 @@ Public Class FakturePrintForm
             ' "ERROR:" is six characters long, so only the device text after it is shown.
             ' Otherwise the number follows "BF:" for a receipt or "RF:" for a refund, each three
             ' characters. Everything after the tag is trimmed and parsed, so "BF: 1234" plus a
-            ' line break gives 1234, but any other text after the number makes Integer.Parse
-            ' throw.
+            ' line break gives 1234, but with any other text after the number nothing is stored.
             Dim intx As Integer = InputString.IndexOf("ERROR:")
             If intx <> -1 Then
                 WarningMessage(InputString.Substring(intx + 6))
@@ -1412,11 +1417,14 @@ Public Class FakturePrintForm
                 If intx <> -1 Then
                     s = InputString.Substring(intx + 3)
                     s = s.Trim
-                    classRMZag.Faktura_UbaciBF(myFazID, Integer.Parse(s))
-                    If _SetBFCallback IsNot Nothing Then
-                        _SetBFCallback.Invoke(s)
+                    Dim fb As Integer = -1
+                    If Integer.TryParse(s, fb) Then
+                        classRMZag.Faktura_UbaciBF(myFazID, fb)
+                        If _SetBFCallback IsNot Nothing Then
+                            _SetBFCallback.Invoke(s)
+                        End If
+                        myBF = s
                     End If
-                    myBF = s
                 End If
 
             End If
@@ -1455,11 +1463,14 @@ Public Class FakturePrintForm
                     intx = s1.LastIndexOf(";")
                     s = s1.Substring(intx + 1)
                     s = s.Trim
-                    classRMZag.Faktura_UbaciBF(myFazID, Integer.Parse(s))
-                    If _SetBFCallback IsNot Nothing Then
-                        _SetBFCallback.Invoke(s)
+                    Dim fb As Integer = -1
+                    If Integer.TryParse(s, fb) Then
+                        classRMZag.Faktura_UbaciBF(myFazID, fb)
+                        If _SetBFCallback IsNot Nothing Then
+                            _SetBFCallback.Invoke(s)
+                        End If
+                        myBF = s
                     End If
-                    myBF = s
                 End If
 
             End If
@@ -1481,20 +1492,26 @@ Public Class FakturePrintForm
 
 
                         s = sd.Substring(ixa + 1, ixb - ixa - 1)
-                        classRMZag.Faktura_UbaciBF(myFazID, Integer.Parse(s))
-                        If _SetBFCallback IsNot Nothing Then
-                            _SetBFCallback.Invoke(s)
+                        Dim fb As Integer = -1
+                        If Integer.TryParse(s, fb) Then
+                            classRMZag.Faktura_UbaciBF(myFazID, fb)
+                            If _SetBFCallback IsNot Nothing Then
+                                _SetBFCallback.Invoke(s)
+                            End If
+                            myBF = s
                         End If
-                        myBF = s
                     Else
                         s = sd.Substring(ixb)
                         ix = s.IndexOf(";")
                         s = s.Substring(1, ix - 1)
-                        classRMZag.Faktura_UbaciBF(myFazID, Integer.Parse(s))
-                        If _SetBFCallback IsNot Nothing Then
-                            _SetBFCallback.Invoke(s)
+                        Dim fb As Integer = -1
+                        If Integer.TryParse(s, fb) Then
+                            classRMZag.Faktura_UbaciBF(myFazID, fb)
+                            If _SetBFCallback IsNot Nothing Then
+                                _SetBFCallback.Invoke(s)
+                            End If
+                            myBF = s
                         End If
-                        myBF = s
                     End If
                 End If
             End If
@@ -1537,22 +1554,28 @@ Public Class FakturePrintForm
                             If Not _JeLiReklamirani Then
                                 If sa = "RECEIPT_NUMBER" Then
                                     s = tbl.Rows(j)(k)
-                                    classRMZag.Faktura_UbaciBF(myFazID, Integer.Parse(s))
-                                    If _SetBFCallback IsNot Nothing Then
-                                        _SetBFCallback.Invoke(s)
+                                    Dim fb As Integer = -1
+                                    If Integer.TryParse(s, fb) Then
+                                        classRMZag.Faktura_UbaciBF(myFazID, fb)
+                                        If _SetBFCallback IsNot Nothing Then
+                                            _SetBFCallback.Invoke(s)
+                                        End If
+                                        myBF = s
                                     End If
-                                    myBF = s
                                     Exit For
                                 End If
                             Else
                                 ' A refund is read from this column instead of RECEIPT_NUMBER.
                                 If sa = "REFOUND_RECEIPT_NUMBER" Then
                                     s = tbl.Rows(j)(k)
-                                    classRMZag.Faktura_UbaciBF(myFazID, Integer.Parse(s))
-                                    If _SetBFCallback IsNot Nothing Then
-                                        _SetBFCallback.Invoke(s)
+                                    Dim fb As Integer = -1
+                                    If Integer.TryParse(s, fb) Then
+                                        classRMZag.Faktura_UbaciBF(myFazID, fb)
+                                        If _SetBFCallback IsNot Nothing Then
+                                            _SetBFCallback.Invoke(s)
+                                        End If
+                                        myBF = s
                                     End If
-                                    myBF = s
                                     Exit For
                                 End If
                             End If

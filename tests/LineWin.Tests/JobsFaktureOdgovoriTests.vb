@@ -293,6 +293,27 @@ Public Class JobsFaktureOdgovoriTests
         End Using
     End Sub
 
+    ' The invoice print window's NSC printer (watcher type 0) answers closing the receipt with a number that is no number
+    ' ("56,1,______,_,__;0,A7,0;"): the reply's handler, on the watcher's thread, stores no fiscal number and ends
+    ' instead of throwing there (which ends the program).
+    <Fact>
+    Public Sub PrintersReplyWithAReceiptNumberThatIsNoNumberStoresNone()
+        Dim odgovor = Path.Combine(Path.GetTempPath(), "JobsFaktureOdgovor_" & Guid.NewGuid().ToString("N") & ".txt")
+        File.WriteAllText(odgovor, "56,1,______,_,__;0,A7,0;" & vbCrLf)
+        Try
+            Using p As New FakturePrintForm, fsw As New FileSystemWatcher
+                Dim t = GetType(FakturePrintForm)
+                t.GetProperty("fswIn", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(p, fsw)
+                Dim e As New FileSystemEventArgs(WatcherChangeTypes.Changed, Path.GetTempPath(), Path.GetFileName(odgovor))
+                Dim citanje = System.Threading.Tasks.Task.Run(Sub() t.GetMethod("fswIn_Changed", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(p, New Object() {fsw, e}))
+                Assert.True(citanje.Wait(20000))
+                Assert.Null(p.myBF)
+            End Using
+        Finally
+            File.Delete(odgovor)
+        End Try
+    End Sub
+
     ''' <summary>A VP other document (OstaliForm) of today saved with the lines given (code, quantity in); the screen, open.</summary>
     Private Shared Function DrugiDokument(ByVal f As MainForm, ByVal ParamArray stavke As Object()()) As OstaliForm
         Dim o = Otvori(Of OstaliForm)(f, f.rpVP, f.btnVPOstaliDokumenti)
