@@ -994,6 +994,7 @@ Public Class FakturePrintForm
     Private Sub PrintRacuna_RSAPI(ByRef strErr As String)
         priRSAPI = New classRSAPI(FiskOutG, FiskInG, apiRSToken, FiskPeldetixModelG)
 
+        Dim rf As String = myRF
         If Not String.IsNullOrEmpty(myRF) Then
             Dim RacunOdg As StatusResponse
             RacunOdg = priRSAPI.ProvjeraStatusa(strErr)
@@ -1002,12 +1003,12 @@ Public Class FakturePrintForm
                 Exit Sub
             End If
 
-            ' For a refund, myRF is prefixed with the first two dash-separated parts of the
-            ' device's lastInvoiceNumber: "X-Y-100" with myRF "57" becomes "X-Y-57". sa(1) needs
-            ' at least two parts, and myRF keeps the prefixed value after this call.
+            ' For a refund, myRF is sent prefixed with the first two dash-separated parts of the
+            ' device's lastInvoiceNumber: "X-Y-100" with myRF "57" sends "X-Y-57". sa(1) needs
+            ' at least two parts. myRF itself keeps "57", so a retry prefixes it afresh.
             Dim sa() As String = RacunOdg.lastInvoiceNumber.Split({"-"c}, StringSplitOptions.RemoveEmptyEntries)
             If sa.Length > 0 Then
-                myRF = sa(0) & "-" & sa(1) & "-" & myRF
+                rf = sa(0) & "-" & sa(1) & "-" & myRF
             Else
                 strErr = "Greška čitanja serijskog broja uređaja. Error: lastInvoiceNumber"
                 Exit Sub
@@ -1017,9 +1018,9 @@ Public Class FakturePrintForm
         Try
             Dim RacunOdg As RacunOdgovor
             If myIsTrainingFisk = True Then
-                RacunOdg = priRSAPI.PrintRacuna(myFazID, myBF, NullToPrazno(myRF), myPartner, myDTStavke, myDTNP, myVS, myBrojRacuna, False, False, strErr, "Training")
+                RacunOdg = priRSAPI.PrintRacuna(myFazID, myBF, NullToPrazno(rf), myPartner, myDTStavke, myDTNP, myVS, myBrojRacuna, False, False, strErr, "Training")
             Else
-                RacunOdg = priRSAPI.PrintRacuna(myFazID, myBF, NullToPrazno(myRF), myPartner, myDTStavke, myDTNP, myVS, myBrojRacuna, False, False, strErr, "")
+                RacunOdg = priRSAPI.PrintRacuna(myFazID, myBF, NullToPrazno(rf), myPartner, myDTStavke, myDTNP, myVS, myBrojRacuna, False, False, strErr, "")
             End If
             ' Training mode applies to one receipt only. When PrintRacuna throws, this reset is
             ' skipped and training stays on for the next attempt.
