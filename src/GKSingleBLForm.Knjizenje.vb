@@ -458,7 +458,7 @@ Partial Public Class GKSingleBLForm
                     row("PARTNER") = lbnPartner.Text
                     row("PROTUKONTO") = lbnKontoBlagajne.Text
                     row("K_TIPKONTA") = _Konto1SchemaTip
-                    row("GKM_PDVOsnovicaIzlaz") = ceOsnovicaUlaz.EditValue
+                    row("GKM_PDVOsnovicaIzlaz") = ceOsnovicaIzlaz.EditValue
                     row("GKM_PDVOsnovicaUlaz") = 0D
                     row("GKM_PDVIznos") = cePDVIznos.EditValue
                     row("GKM_PDVKnjiga") = LookUpPDVKnjiga.EditValue
