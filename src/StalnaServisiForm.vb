@@ -122,7 +122,7 @@ Public Class StalnaServisiForm
         nov_id = classSSDnevni.Amortizacija_Stalna(nizSifri, CDate(deOdDat.EditValue), CDate(deDoDat.EditValue))
         SetHourGlass(False)
         ' Success means a non-blank id that does not start with "ERROR:". Otherwise the form stays
-        ' open and the caller is not notified.
+        ' open and the caller is not notified; an "ERROR:" reply is shown.
         If Not String.IsNullOrWhiteSpace(nov_id) AndAlso Not nov_id.StartsWith("ERROR:") Then
             If _PopulateSSDnevniCallback IsNot Nothing Then
                 ' Document number is prefix, id and end-date year, e.g. id 57 gives "AMOR-57-"
@@ -133,6 +133,8 @@ Public Class StalnaServisiForm
             SetHourGlass(False)
             Sviraj("STAVKA")
             Me.Close()
+        ElseIf Not String.IsNullOrWhiteSpace(nov_id) Then
+            WarningMessage(nov_id)
         End If
     End Sub
 
@@ -150,6 +152,8 @@ Public Class StalnaServisiForm
             SetHourGlass(False)
             Sviraj("STAVKA")
             Me.Close()
+        ElseIf Not String.IsNullOrWhiteSpace(nov_id) Then
+            WarningMessage(nov_id)
         End If
     End Sub
 
@@ -168,6 +172,8 @@ Public Class StalnaServisiForm
             SetHourGlass(False)
             Sviraj("STAVKA")
             Me.Close()
+        ElseIf Not String.IsNullOrWhiteSpace(nov_id) Then
+            WarningMessage(nov_id)
         End If
     End Sub
 End Class

@@ -185,6 +185,19 @@ Public Class JobsStalnaTests
         End Using
     End Sub
 
+    ' Depreciation of the laptop from 1 July back to 30 June: the server makes no order and answers "ERROR:"; the
+    ' service window says so (one message) and stays open, and the journal has no depreciation order.
+    <Fact>
+    Public Sub DepreciationTheServerRefusesIsReported()
+        Using f As New MainForm
+            Dim d = Nabavka(f)
+            Assert.Equal(1, Servis(f, d, d.btnAmortizacija, {"100"}, New Date(Today.Year, 7, 1), New Date(Today.Year, 6, 30)))
+            f.MdiChildren.OfType(Of StalnaServisiForm)().Single().Close()
+            Assert.True(d.GViewTree.LocateByValue(0, d.collSSM_VN, "AMOR") < 0)
+            d.Close()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub JournalLineIsEditedAndALineAndAnOrderAreDeleted()
         Using f As New MainForm
