@@ -1375,26 +1375,12 @@ Public Class FakturePrintForm
                         s = sd.Substring(ixa + 1, ixb - ixa - 1)
                         ' Anything but a whole number is not stored, and the handler still ends
                         ' with fswIn.Dispose.
-                        Dim fb As Integer = -1
-                        If Integer.TryParse(s, fb) Then
-                            classRMZag.Faktura_UbaciBF(myFazID, fb)
-                            If _SetBFCallback IsNot Nothing Then
-                                _SetBFCallback.Invoke(s)
-                            End If
-                            myBF = s
-                        End If
+                        UpisiBF(s)
                     Else
                         s = sd.Substring(ixb)
                         ix = s.IndexOf(";")
                         s = s.Substring(1, ix - 1)
-                        Dim fb As Integer = -1
-                        If Integer.TryParse(s, fb) Then
-                            classRMZag.Faktura_UbaciBF(myFazID, fb)
-                            If _SetBFCallback IsNot Nothing Then
-                                _SetBFCallback.Invoke(s)
-                            End If
-                            myBF = s
-                        End If
+                        UpisiBF(s)
                     End If
                 End If
             End If
@@ -1418,14 +1404,7 @@ Public Class FakturePrintForm
                 If intx <> -1 Then
                     s = InputString.Substring(intx + 3)
                     s = s.Trim
-                    Dim fb As Integer = -1
-                    If Integer.TryParse(s, fb) Then
-                        classRMZag.Faktura_UbaciBF(myFazID, fb)
-                        If _SetBFCallback IsNot Nothing Then
-                            _SetBFCallback.Invoke(s)
-                        End If
-                        myBF = s
-                    End If
+                    UpisiBF(s)
                 End If
 
             End If
@@ -1464,14 +1443,7 @@ Public Class FakturePrintForm
                     intx = s1.LastIndexOf(";")
                     s = s1.Substring(intx + 1)
                     s = s.Trim
-                    Dim fb As Integer = -1
-                    If Integer.TryParse(s, fb) Then
-                        classRMZag.Faktura_UbaciBF(myFazID, fb)
-                        If _SetBFCallback IsNot Nothing Then
-                            _SetBFCallback.Invoke(s)
-                        End If
-                        myBF = s
-                    End If
+                    UpisiBF(s)
                 End If
 
             End If
@@ -1493,26 +1465,12 @@ Public Class FakturePrintForm
 
 
                         s = sd.Substring(ixa + 1, ixb - ixa - 1)
-                        Dim fb As Integer = -1
-                        If Integer.TryParse(s, fb) Then
-                            classRMZag.Faktura_UbaciBF(myFazID, fb)
-                            If _SetBFCallback IsNot Nothing Then
-                                _SetBFCallback.Invoke(s)
-                            End If
-                            myBF = s
-                        End If
+                        UpisiBF(s)
                     Else
                         s = sd.Substring(ixb)
                         ix = s.IndexOf(";")
                         s = s.Substring(1, ix - 1)
-                        Dim fb As Integer = -1
-                        If Integer.TryParse(s, fb) Then
-                            classRMZag.Faktura_UbaciBF(myFazID, fb)
-                            If _SetBFCallback IsNot Nothing Then
-                                _SetBFCallback.Invoke(s)
-                            End If
-                            myBF = s
-                        End If
+                        UpisiBF(s)
                     End If
                 End If
             End If
@@ -1555,28 +1513,14 @@ Public Class FakturePrintForm
                             If Not _JeLiReklamirani Then
                                 If sa = "RECEIPT_NUMBER" Then
                                     s = tbl.Rows(j)(k)
-                                    Dim fb As Integer = -1
-                                    If Integer.TryParse(s, fb) Then
-                                        classRMZag.Faktura_UbaciBF(myFazID, fb)
-                                        If _SetBFCallback IsNot Nothing Then
-                                            _SetBFCallback.Invoke(s)
-                                        End If
-                                        myBF = s
-                                    End If
+                                    UpisiBF(s)
                                     Exit For
                                 End If
                             Else
                                 ' A refund is read from this column instead of RECEIPT_NUMBER.
                                 If sa = "REFOUND_RECEIPT_NUMBER" Then
                                     s = tbl.Rows(j)(k)
-                                    Dim fb As Integer = -1
-                                    If Integer.TryParse(s, fb) Then
-                                        classRMZag.Faktura_UbaciBF(myFazID, fb)
-                                        If _SetBFCallback IsNot Nothing Then
-                                            _SetBFCallback.Invoke(s)
-                                        End If
-                                        myBF = s
-                                    End If
+                                    UpisiBF(s)
                                     Exit For
                                 End If
                             End If
@@ -1664,6 +1608,19 @@ Public Class FakturePrintForm
             End If
         End If
         fswIn.Dispose()
+    End Sub
+    ''' <summary>
+    ''' Stores the device's fiscal number on the invoice and hands it on, only when it is a whole
+    ''' number; any other text stores nothing.
+    ''' </summary>
+    Private Sub UpisiBF(ByVal s As String)
+        Dim fb As Integer
+        If Not Integer.TryParse(s, fb) Then Exit Sub
+        classRMZag.Faktura_UbaciBF(myFazID, fb)
+        If _SetBFCallback IsNot Nothing Then
+            _SetBFCallback.Invoke(s)
+        End If
+        myBF = s
     End Sub
     ''' <summary>
     ''' This keeps neto and bruto exclusive. Unchecking one leaves the other as it is.
